@@ -1,0 +1,8 @@
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+    public partial class DialogEstPasteConfirm
+    {
+    }
+}

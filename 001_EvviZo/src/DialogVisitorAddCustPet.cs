@@ -1,0 +1,275 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Windows.Forms;
+using System.Data.SqlClient;
+using System.Drawing;
+using w = PetCrew7.Functions.SystemConfiguration;
+using g = PetCrew7.Functions.Constants;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+    public partial class DialogVisitorAddCustPet : Form
+    {
+
+        private bool GuardarHanndle;
+
+        public string customer_id;
+        public string cust_no;
+        public String cust_name_family;
+        public String cust_name_first;
+        public List<string> pet_name_list;
+        public DialogVisitorAddCustPet(bool is_addcust)
+        {
+            Load += new EventHandler(DialogVisitorAddCustPet_Load);
+            Shown += new EventHandler(DialogVisitorAddCustPet_Shown);
+            customer_id = "";
+            pet_name_list = new List<string>();
+            // Setting controls through the wrapper properties in InitializeComponent is what
+            // attaches their event handlers, so the fields must not be assigned directly.
+            InitializeComponent();
+
+            // The flag is only stored here; the constructor assigns it after InitializeComponent,
+            // once the controls exist.
+            GuardarHanndle = is_addcust;
+        }
+
+
+        private void btn_cancel_Click(object sender, EventArgs e)
+        {
+            DialogResult = System.Windows.Forms.DialogResult.Cancel;
+            Close();
+        }
+
+        private void tbx_cust_no_input_TextChanged(object sender, EventArgs e)
+        {
+
+            var textbox = (TextBox)sender;
+
+            //数字だけ、なおかつ、決められた桁数の場合、DBから引いてくる
+            if (Information.IsNumeric(textbox.Text) && textbox.TextLength == w.GetCustNoDigit())
+            {
+                // The lookup runs only when the text is numeric and exactly GetCustNoDigit() long,
+                // so partial typing never reaches the database; the number is passed as a
+                // parameter, not concatenated into the SQL.
+                var sNumber = textbox.Text;
+                var sSearchSql = "SELECT " + g.TBL_CUSTDATA + ".customer_id,";
+                sSearchSql = sSearchSql + g.TBL_CUSTDATA + ".customer_no," + g.TBL_CUSTDATA + ".name_family," + g.TBL_CUSTDATA + ".name_first FROM "  + g.TBL_CUSTDATA + " WHERE " + "customer_no = @customer_no";
+                sSearchSql = sSearchSql + " AND " + g.TBL_CUSTDATA + ".disabled = 'FALSE'";
+                var dataSet = new SqlDataAdapter(sSearchSql, g.Conn);
+                dataSet.SelectCommand.Parameters.AddWithValue("@customer_no", sNumber);
+                var dtbl = new DataTable() ;
+                dataSet.Fill(dtbl);
+
+                //1件ヒットした場合、ヒットした件数が１つなら
+                if (dtbl.Rows.Count > 0)
+                {
+                    // Only the first row is used, so if several enabled rows share a customer
+                    // number, the rest are ignored.
+                    var row = dtbl.Rows[0];
+
+                    //飼主の苗字と名前をスペースでつないで表示する
+                    lbl_cust_name.Text = Conversions.ToString(row[g.TBL_CUST_NAME_FAMILY]) + g.SPACE + Conversions.ToString(row[g.TBL_CUST_NAME_FIRST]);
+
+                    // customer_id keeps the last matched id. A later miss or wrong-length entry
+                    // clears the name label but leaves this value as it was.
+                    customer_id = Conversions.ToString(row[g.TBCUSTID]);
+                    lbl_warn_cust_no_notexist.Visible = false;
+                }
+                else
+                {
+                    //0件の場合は姓名のTBには何もうつさない
+                    lbl_cust_name.Text = "";
+
+                    //存在しない飼い主番号が入力された飼主名のところに表示
+                    lbl_warn_cust_no_notexist.Text = g.CUST_NO_NOTEXIST;
+                    // The same warning label serves both cases, "not found" and "wrong digit
+                    // count"; its text is replaced each time before it is shown.
+                    lbl_warn_cust_no_notexist.Visible = true;
+                }
+            }
+            else
+            {
+                //ハイフン等がまじっていたら飼い主名には何もうつさない
+                lbl_cust_name.Text = "";
+
+                //飼い主番号が決められた桁数じゃなかったら飼い主名のところに警告をうつす
+                lbl_warn_cust_no_notexist.Text = Conversions.ToString(w.GetCustNoDigit()) + g.CUST_NO_WRONG_DIGIT;
+                // The warning text is built from the configured digit count, so the message
+                // follows GetCustNoDigit() without further change.
+                lbl_warn_cust_no_notexist.Visible = true;
+            }
+        }
+
+        private string written_country_number()
+        {
+            var sNum = "";
+
+            return sNum;
+        }
+        private void lbx_blank_customer_no_DoubleClick(object sender, EventArgs e)
+        {
+        }
+
+        private void tbx_physicalcard_input_KeyUp(object sender, KeyEventArgs e)
+        {
+            var textbox = (TextBox)sender;
+            // The next-number label is visible only while its text equals g.NUMBER exactly; the
+            // comparison is case-sensitive.
+            if (Operators.CompareString(lbl_next_cust_no.Text, g.NUMBER, false) == 0)
+            {
+                lbl_next_cust_no.Visible = true;
+            }
+            else
+            {
+                lbl_next_cust_no.Visible = false;
+            }
+        }
+
+        private void tbx_customer_no_TextChanged(object sender, EventArgs e)
+        {
+
+            var textbox = (TextBox)sender;
+
+            if (Operators.CompareString(lbl_warn_cust_no_notexist.Text, g.NUMBER, false) == 0)
+            {
+                lbl_warn_cust_no_notexist.Visible = true;
+            }
+            else
+            {
+                lbl_warn_cust_no_notexist.Visible = false;
+            }
+        }
+        private string get_cust_name()
+        {
+            string customer_name = "";
+            return customer_name;
+        }
+
+        private void lbx_blank_customer_no_SelectedIndexChanged(object sender, EventArgs e)
+        {
+            // SelectedItem is null when the selection is cleared, and this line would then throw.
+            tbx_customer_no.Text = lbx_blank_customer_no.SelectedItem.ToString();
+        }
+
+        private void tbx_blank_no_start_TextChanged(object sender, EventArgs e)
+        {
+        }
+
+        private void tbx_custname_family_TextChanged(object sender, EventArgs e)
+        {
+        }
+
+        private void updown_pet_count_ValueChanged(object sender, EventArgs e)
+        {
+        }
+
+        private void textbox_TextChanged(object sender, EventArgs e)
+        {
+
+            // This one handler is shared by all five pet text boxes and re-evaluates every panel,
+            // whichever box changed.
+            if (tbx_pet1.TextLength != 0 && g.IsMatch(tbx_pet1.Text))
+            {
+                // A filled name that passes g.IsMatch gets a translucent black panel (alpha 170);
+                // anything else gets opaque grey (167,167,167).
+                pnl_pet1.BackColor = Color.FromArgb(170, 0, 0, 0);
+            }
+            else
+            {
+                pnl_pet1.BackColor = Color.FromArgb(167, 167, 167);
+            }
+
+            if (tbx_pet2.TextLength != 0 && g.IsMatch(tbx_pet2.Text))
+            {
+                // Panels 2 to 5 are greyed only when the pet count reaches their index, so a slot
+                // above the chosen count keeps whatever color it had. Pet 1 is always recolored.
+                pnl_pet2.BackColor = Color.FromArgb(170, 0, 0, 0);
+            }
+            else if (updown_pet_count.Value >= 2)
+            {
+                pnl_pet2.BackColor = Color.FromArgb(167, 167, 167);
+            }
+
+            if (tbx_pet3.TextLength != 0 && g.IsMatch(tbx_pet3.Text))
+            {
+                pnl_pet3.BackColor = Color.FromArgb(170, 0, 0, 0);
+            }
+            else if (updown_pet_count.Value >= 3)
+            {
+                pnl_pet3.BackColor = Color.FromArgb(167, 167, 167);
+            }
+
+            if (tbx_pet4.TextLength != 0 && g.IsMatch(tbx_pet4.Text))
+            {
+                pnl_pet4.BackColor = Color.FromArgb(170, 0, 0, 0);
+            }
+            else if (updown_pet_count.Value >= 4)
+            {
+                pnl_pet4.BackColor = Color.FromArgb(167, 167, 167);
+            }
+
+            //文字数が０文字じゃなかったら、true
+            if (tbx_pet5.TextLength != 0 && g.IsMatch(tbx_pet5.Text))
+            {
+                pnl_pet5.BackColor = Color.FromArgb(170, 0, 0, 0);
+            }
+            else if (updown_pet_count.Value >= 5)
+            {
+                pnl_pet5.BackColor = Color.FromArgb(167, 167, 167);
+            }
+        }
+
+        private void btn_nextnumber_Click(object sender, EventArgs e)
+        {
+        }
+
+        private void btn_rangesave_Click(object sender, EventArgs e)
+        {
+        }
+
+        private void btn_searchagain_Click(object sender, EventArgs e)
+        {
+        }
+
+
+        private void tbx_customer_no_KeyUp(object sender, KeyEventArgs e)
+        {
+
+            //読み込んだ飼主番号がこっくあんらしくなかったら、修正を加える(14440)
+            var textbox = (TextBox)sender;
+            // The digit count picks which pair of constants is checked. With 5 digits, only the
+            // DEUTSCH pair is compared; any other count uses the KOKUASN pair.
+            if (w.GetCustNoDigit() == 5)
+            {
+                if (textbox.Text.Equals(g.COUNTRY_NUM_DEUTSCH))
+                {
+                    textbox.Text = g.COUNTRY_NUM_DEUTSCH_MATCH;
+                    // Replacing Text moves the caret to the start, so it is put back at the end to
+                    // let typing continue.
+                    textbox.SelectionStart = textbox.Text.Length;
+                }
+            }
+            else
+            {
+                if (textbox.Text.Equals(g.COUNTRY_NUM_KOKUASN))
+                {
+                    textbox.Text = g.COUNTRY_NUM_KOKUASN_MATCH;
+                    textbox.SelectionStart = textbox.Text.Length;
+                }
+            }
+        }
+
+        private void DialogVisitorAddCustPet_Click(object sender, EventArgs e)
+        {
+        }
+
+        private void btn_ok_Click(object sender, EventArgs e)
+        {
+
+        }
+
+    }
+}

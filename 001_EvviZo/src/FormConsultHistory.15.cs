@@ -1,0 +1,864 @@
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Runtime.CompilerServices;
+using System.Text;
+using System.Windows.Forms;
+using w;
+
+namespace EvviZo
+{
+    public partial class FormConsultHistory : Form
+    {
+        private string a(DataRow dr, string Comment, int MaxLen)
+        {
+            string Adoctor = Conversions.ToString(dr[global::g.kk.ahbq()]);
+            string Vdoctor = "";
+
+            string[] tmpVe = Strings.Split(Conversions.ToString(dr[global::g.kk.ahcf()]), global::g.kk.zae());
+            if (tmpVe.Length == 2)
+            {
+                if (Operators.CompareString(tmpVe[0], global::g.kk.ylh(), false) == 0 & Operators.CompareString(tmpVe[1], global::g.kk.ylh(), false) == 0)
+                {
+                    Vdoctor = "";
+                }
+                else
+                {
+                    Vdoctor = Operators.CompareString(tmpVe[0], global::g.kk.ylh(), false) == 0 ? tmpVe[1] + global::g.kk.ahch() : tmpVe[0] + global::g.kk.ahcg();
+                }
+            }
+            else
+            {
+                Vdoctor = "";
+            }
+
+            string StaffName = Conversions.ToString(dr[global::g.kk.ahcc()]) + global::g.kk.xtr() + Conversions.ToString(dr[global::g.kk.ahbt()]);
+            string LastDate = Conversions.ToString(dr[global::g.kk.ahbr()]);
+            string Termed = Conversions.ToString(dr[global::g.kk.ahbs()]);
+
+            string[] tmpYMD = Strings.Split(LastDate, global::g.kk.ypl(), -1, CompareMethod.Binary);
+            if (tmpYMD.Length == 2)
+            {
+                if (Operators.CompareString(tmpYMD[1], "", false) == 0)
+                {
+                    LastDate = tmpYMD[0] + Termed;
+                }
+                else if (Operators.CompareString(tmpYMD[0], "", false) == 0)
+                {
+                    LastDate = tmpYMD[1] + Termed;
+                }
+                else
+                {
+                    LastDate = tmpYMD[0] + global::g.kk.ypm() + tmpYMD[1] + Termed;
+                }
+            }
+            else
+            {
+                LastDate = tmpYMD[0] + Termed;
+            }
+
+            if (Operators.CompareString(Adoctor, "", false) == 0)
+            {
+                Adoctor = global::g.kk.anrb();
+            }
+
+            if (Operators.CompareString(Vdoctor, "", false) == 0)
+            {
+                Vdoctor = global::g.kk.anrb();
+            }
+
+            if (Operators.CompareString(StaffName, global::g.kk.xtr(), false) == 0)
+            {
+                StaffName = global::g.kk.anrb();
+            }
+
+            if (Operators.CompareString(LastDate, "", false) == 0)
+            {
+                LastDate = global::g.kk.anrb();
+            }
+
+            Comment = Comment.Replace(global::g.kk.anrc(), Conversions.ToString(MaxLen));
+            Comment = Comment.Replace(global::g.kk.anrd(), Adoctor);
+            Comment = Comment.Replace(global::g.kk.anre(), Vdoctor);
+            Comment = Comment.Replace(global::g.kk.anrf(), StaffName);
+            Comment = Comment.Replace(global::g.kk.anrg(), LastDate);
+            return Comment;
+        }
+
+        private void nak(object sender, WebBrowserDocumentCompletedEventArgs args)
+        {
+            WebBrowser browser = (WebBrowser)sender;
+            string tag_name = global::g.kk.anqz();
+            HtmlElementCollection elements = browser.Document.GetElementsByTagName(tag_name);
+            foreach (HtmlElement element in elements)
+            {
+                element.Click -= yf;
+                element.Click += yf;
+            }
+
+            HtmlElement body = browser.Document.Body;
+            body.Style = body.Style + global::g.kk.anra();
+        }
+
+        private void wvt(string type, int hakenIndex, string miruTermed)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        u(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        wD(hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        Q(hakenIndex, miruTermed);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        __n7902699be42c8a8e46fbbb45(hakenIndex, miruTermed);
+                        break;
+                    }
+            }
+        }
+
+        private void v(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        wa(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.FilaExam, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wR(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        w6(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void G(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        wc(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.NekoExam, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wT(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        wO(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void H(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        wQ(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.NyoExam, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wL(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        wB(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void r(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        we(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.BenExam, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wU(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        w5(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void z(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxj:
+                    {
+                        wo(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void q(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        wH(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.Vac, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wp(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        wZ(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void K(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        wK(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.Fila, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wI(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        wY(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void s(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxk:
+                    {
+                        a(ConsultTypeEnum.Nomi, hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxj:
+                    {
+                        wn(hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxl:
+                    {
+                        wk(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void d(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxi:
+                    {
+                        wE(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxk:
+                    {
+                        a(ConsultTypeEnum.Kyoken, hakenIndex);
+                        break;
+                    }
+
+                case var case2 when case2 == mxj:
+                    {
+                        wf(hakenIndex);
+                        break;
+                    }
+
+                case var case3 when case3 == mxl:
+                    {
+                        wC(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void a(SqlCommand sql_cmd, List<int> haken_no_array)
+        {
+            // リストが0件の場合は処理しない。
+            if (haken_no_array.Count == 0)
+                return;
+            try
+            {
+                var sb = new StringBuilder();
+
+                sb.Append(global::g.kk.ypv() + global::w.ac.B + global::g.kk.anpb());
+                sb.Append(global::g.kk.you() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.yov());
+                sb.Append(global::g.kk.anpc());
+                sb.Append(global::g.kk.anpd());
+                int cnt = checked(haken_no_array.Count - 1);
+                int i = 0;
+                for (i = 0; i <= cnt; i = checked(i + 1))
+                {
+                    sb.Append((i != 0 ? global::g.kk.zae() : "") + Conversions.ToString(haken_no_array[i]));
+                }
+
+                sb.Append(global::g.kk.ytg());
+
+                // 検索実行
+                sql_cmd.CommandText = sb.ToString();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                myl = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i1 = 0;
+                for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
+                {
+                    DataRow dr = dr_arr[i1];
+                    myl.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        private void y(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxj:
+                    {
+                        wi(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxl:
+                    {
+                        wl(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void wl(int hakenIndex)
+        {
+            var rcd = global::w.e.CheckLicense(true);
+            if (Conversions.ToBoolean(!rcd))
+                return;
+            if (MessageBox.Show(global::g.kk.anow(), global::g.kk.aghz(),
+                MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk,
+                MessageBoxDefaultButton.Button2) == DialogResult.Yes)
+            {
+                DataRow[] dr_arr = myl.Select(global::g.kk.anox() + Conversions.ToString(hakenIndex));
+                if (dr_arr.Length > 0)
+                {
+                    DataRow dr = dr_arr[0];
+                    // トランザクションを作成する
+                    try
+                    {
+                        using (SqlConnection sql_con = new SqlConnection(global::w.ac.Q))
+                        {
+                            sql_con.Open();
+                            SqlCommand sql_cmd = sql_con.CreateCommand();
+                            sql_cmd.Transaction = sql_con.BeginTransaction();
+                            checked
+                            {
+                                // 問診票のアポイント内容を削除する
+                                int apoint_no = Microsoft.VisualBasic.CompilerServices.Versioned.IsNumeric(dr[global::g.kk.ankh()]) ? Conversions.ToInteger(dr[global::g.kk.ankh()]) : -1;
+                                if (apoint_no != -1)
+                                {
+                                    sql_cmd.CommandText = global::g.kk.yyl() + global::w.ac.O + global::g.kk.angq() + Conversions.ToString(apoint_no) + global::g.kk.yqa();
+                                    sql_cmd.ExecuteNonQuery();
+                                }
+
+                                // 問診情報の削除
+                                sql_cmd.CommandText = global::g.kk.yyl() + global::w.ac.B + global::g.kk.anfw() + Conversions.ToString(hakenIndex) + global::g.kk.yqa();
+                                sql_cmd.ExecuteNonQuery();
+                                sql_cmd.Transaction.Commit();
+                            }
+                        }
+
+                        global::w.e.ShowNotice(global::g.kk.anoy(), global::a.ab.Forms.MDIParentStart);
+
+                        // データ取得
+                        F(mta.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
+                    }
+                    catch (Exception ex)
+                    {
+                        ProjectData.SetProjectError(ex);
+                        Exception ex2 = ex;
+                        MessageBox.Show(global::g.kk.anmd() + ex2.Message, global::g.kk.aaca(),
+                            MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                        ProjectData.ClearProjectError();
+                    }
+                }
+                // キャンセルで抜ける
+            }
+        }
+
+        private void w(SqlCommand sql_cmd, List<int> haken_no_array)
+        {
+            // リストが0件の場合は処理しない。
+            if (haken_no_array.Count == 0)
+                return;
+            try
+            {
+                var sb = new StringBuilder();
+
+                sb.Append(global::g.kk.ypv() + global::w.ac.U + global::g.kk.anos());
+                sb.Append(global::g.kk.you() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.yov());
+                sb.Append(global::g.kk.anot());
+                sb.Append(global::g.kk.anou());
+                int cnt = checked(haken_no_array.Count - 1);
+                int i = 0;
+                for (i = 0; i <= cnt; i = checked(i + 1))
+                {
+                    sb.Append((i != 0 ? global::g.kk.zae() : "") + Conversions.ToString(haken_no_array[i]));
+                }
+
+                sb.Append(global::g.kk.ytg());
+
+                // 検索実行
+                sql_cmd.CommandText = sb.ToString();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mym = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i1 = 0;
+                for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
+                {
+                    DataRow dr = dr_arr[i1];
+                    mym.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        private void __n6b86b273ff34fce19d6b804e(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxj:
+                    {
+                        wu(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        /// <summary>
+        /// コメント情報取得
+        /// </summary>
+        /// <param name="sql_cmd"></param>
+        private void w(SqlCommand sql_cmd)
+        {
+            try
+            {
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_COMMENT + global::g.kk.anoh() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anoi() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mwv = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i = 0;
+                for (i = 0; i < dr_arr.Length; i = checked(i + 1))
+                {
+                    DataRow dr = dr_arr[i];
+                    mwv.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        private void t(string type, int hakenIndex)
+        {
+            switch (type ?? "")
+            {
+                case var @case when @case == mxj:
+                    {
+                        wm(hakenIndex);
+                        break;
+                    }
+
+                case var case1 when case1 == mxl:
+                    {
+                        wP(hakenIndex);
+                        break;
+                    }
+            }
+        }
+
+        private void Z(string haqrdno)
+        {
+            if (!K(haqrdno))
+                return;
+            var sm_kensa = new DialogKensaAddEdit(haqrdno, mta);
+            sm_kensa.FormClosing += frm_kensa_addedit_FormClosing;
+            sm_kensa.ShowDialog(this);
+            if (sm_kensa.is_registered)
+            {
+                F(mta.w, haqrdno);
+            }
+        }
+
+        private void I(string haqrdno)
+        {
+            bool exists_data = v(haqrdno);
+            if (exists_data)
+            {
+                MessageBox.Show(global::g.kk.annw(), global::g.kk.annx(),
+                    MessageBoxButtons.OK, MessageBoxIcon.Information);
+                F(mta.w, haqrdno);
+            }
+            else if (K(haqrdno))
+            {
+                using (var frm_filariaexamadd = new DialogFilariaExamAdd(mta.w, haqrdno))
+                {
+                    frm_filariaexamadd.FormClosing += h;
+                    frm_filariaexamadd.ShowDialog();
+                    if (frm_filariaexamadd.m_is_regist)
+                    {
+                        F(mta.w, haqrdno);
+                    }
+                }
+            }
+        }
+
+        private void Y(string haqrdno)
+        {
+            bool exists_data = G(haqrdno);
+            if (exists_data)
+            {
+                MessageBox.Show(global::g.kk.annu(), global::g.kk.annv(),
+                    MessageBoxButtons.OK, MessageBoxIcon.Information);
+                F(mta.w, haqrdno);
+            }
+            else if (K(haqrdno))
+            {
+                var sm_kensa = new DialogNekoExamAdd(mta.w, haqrdno);
+                sm_kensa.FormClosing += e;
+                sm_kensa.ShowDialog(this);
+                if (sm_kensa.is_registered)
+                {
+                    F(mta.w, haqrdno);
+                }
+            }
+        }
+
+        private void n(string haqrdno)
+        {
+            if (!K(haqrdno))
+                return;
+            var close_form = new DialogNyoExamAddEdit(haqrdno, mvn);
+            close_form.FormClosing += __n2c624232cdd221771294dfbb;
+            close_form.ShowDialog();
+            if (close_form.is_registered)
+            {
+                F(mta.w, haqrdno);
+            }
+        }
+
+        private void k(string haqrdno)
+        {
+            if (!K(haqrdno))
+                return;
+            var close_form = new DialogBenExamAddEdit(haqrdno);
+            close_form.FormClosing += G;
+            close_form.ShowDialog();
+            if (close_form.is_registered)
+            {
+                F(mta.w, haqrdno);
+            }
+        }
+
+        private void nak(SqlCommand sql_cmd)
+        {
+            try
+            {
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + global::g.kk.annn() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anno() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mwa = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i = 0;
+                for (i = 0; i < dr_arr.Length; i = checked(i + 1))
+                {
+                    DataRow dr = dr_arr[i];
+                    mwa.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        /// <summary>
+        /// フィラリア検査情報取得
+        /// </summary>
+        /// <param name="sql_cmd"></param>
+        private void x(SqlCommand sql_cmd)
+        {
+            try
+            {
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_FILA_EXAM + global::g.kk.annm() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mvi = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i = 0;
+                for (i = 0; i < dr_arr.Length; i = checked(i + 1))
+                {
+                    DataRow dr = dr_arr[i];
+                    mvi.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        /// <summary>
+        /// 猫白血病検査情報取得
+        /// </summary>
+        /// <param name="sql_cmd"></param>
+        private void c(SqlCommand sql_cmd)
+        {
+            try
+            {
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + global::g.kk.annk() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.annl() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mvk = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i = 0;
+                for (i = 0; i < dr_arr.Length; i = checked(i + 1))
+                {
+                    DataRow dr = dr_arr[i];
+                    mvk.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        /// <summary>
+        /// 尿検査情報取得
+        /// </summary>
+        /// <param name="sql_cmd"></param>
+        private void g(SqlCommand sql_cmd)
+        {
+            try
+            {
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_NYO_EXAM + global::g.kk.annj() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mvm = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i = 0;
+                for (i = 0; i < dr_arr.Length; i = checked(i + 1))
+                {
+                    DataRow dr = dr_arr[i];
+                    mvm.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        /// <summary>
+        /// 糞便検査情報取得
+        /// </summary>
+        /// <param name="sql_cmd"></param>
+        private void F(SqlCommand sql_cmd)
+        {
+            try
+            {
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_BEN_EXAM + global::g.kk.anni() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                mvq = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i = 0;
+                for (i = 0; i < dr_arr.Length; i = checked(i + 1))
+                {
+                    DataRow dr = dr_arr[i];
+                    mvq.ImportRow(dr);
+                }
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+
+        private void nak(SqlCommand sql_cmd, List<int> haken_no_array)
+        {
+            // リストが0件の場合は処理しない。
+            if (haken_no_array.Count == 0)
+                return;
+            try
+            {
+                var sb = new StringBuilder();
+
+                sb.Append(global::g.kk.ypv() + global::w.ac.oa + global::g.kk.annf());
+                sb.Append(global::g.kk.you() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.yov());
+                sb.Append(global::g.kk.anng());
+                sb.Append(global::g.kk.annh());
+                int cnt = checked(haken_no_array.Count - 1);
+                int i = 0;
+                for (i = 0; i <= cnt; i = checked(i + 1))
+                {
+                    sb.Append((i != 0 ? global::g.kk.zae() : "") + Conversions.ToString(haken_no_array[i]));
+                }
+
+                sb.Append(global::g.kk.ytg());
+
+                // 検索実行
+                sql_cmd.CommandText = sb.ToString();
+                var dt_work = new DataTable();
+                dt_work.Load(sql_cmd.ExecuteReader());
+                myo = dt_work.Clone();
+                DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
+                int i1 = 0;
+                for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
+                {
+                    DataRow dr = dr_arr[i1];
+                    myo.ImportRow(dr);
+                }
+
+                myo.Load(sql_cmd.ExecuteReader());
+            }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                throw new Exception(ex2.Message);
+            }
+        }
+    }
+}

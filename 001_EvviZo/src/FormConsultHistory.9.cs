@@ -1,0 +1,877 @@
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Runtime.CompilerServices;
+using System.Text;
+using System.Windows.Forms;
+
+
+namespace EvviZo
+{
+	public partial class FormConsultHistory : Form
+	{
+		/// <summary>
+		/// Returns ids in the order of the query's result rows, one per row. The first id gets no
+		/// separator, so the list has none at its start, for example "3" then ",7" gives "3,7".
+		/// </summary>
+		private List<int> wut(List<int> ids)
+		{
+			List<int> list = new List<int>();
+			StringBuilder query = new StringBuilder();
+			query.Append((string)g.kk.aoem() + global::w.ac.TBL_BLOOD_EXAM);
+			query.Append((string)g.kk.aoen());
+			for (int i = 0; i < ids.Count; i++)
+			{
+				object separator;
+				if (i != 0)
+				{
+					separator = g.kk.ypo();
+				}
+				else
+				{
+					separator = "";
+				}
+				query.Append((string)separator + Conversions.ToString(ids[i]));
+			}
+			query.Append((string)g.kk.ycw());
+			query.Append((string)g.kk.aoeo());
+			query.Append((string)g.kk.yqa());
+			DataTable dataTable = new DataTable();
+			SqlDataAdapter adapter = new SqlDataAdapter(query.ToString(), global::w.ac.Q);
+			try
+			{
+				adapter.Fill(dataTable);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			foreach (DataRow row in dataTable.Rows)
+			{
+				list.Add(Conversions.ToInteger(row[(string)g.kk.acfv()]));
+			}
+			return list;
+		}
+
+		/// <summary>
+		/// Returns "" when no record exists. Otherwise a boolean column on the record chooses
+		/// between the two certificate layouts, c and x.
+		/// </summary>
+		private string wvj(int examId)
+		{
+			string result = "";
+			try
+			{
+				DataTable dataTable = new DataTable();
+				try
+				{
+					SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_FILA_EXAM + (string)g.kk.anap() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.Q);
+					try
+					{
+						adapter.Fill(dataTable);
+					}
+					finally
+					{
+						if (adapter != null)
+						{
+							((IDisposable)adapter).Dispose();
+						}
+					}
+					if (dataTable.Rows.Count == 0)
+					{
+						return "";
+					}
+					DataRow row = dataTable.Rows[0];
+					if (Conversions.ToBoolean(row[(string)g.kk.ackx()]))
+					{
+						result = c(examId, row);
+					}
+					else
+					{
+						result = x(examId, row);
+					}
+				}
+				finally
+				{
+					dataTable.Dispose();
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				throw ex;
+			}
+			return result;
+		}
+
+		private string x(int examId, DataRow row)
+		{
+			string template = "";
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aoeg() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			DataTable dataTable;
+			try
+			{
+				dataTable = new DataTable();
+				adapter.Fill(dataTable);
+				template = Conversions.ToString(dataTable.Rows[0][(string)g.kk.aoeh()]);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			template = wvf(template);
+			string items = "";
+			string remarks = "";
+			// Each checked flag adds one item name. The separator is used only when items is
+			// already non-empty, so the joined text never starts with a separator.
+			if (Conversions.ToBoolean(row[(string)g.kk.alzp()]))
+			{
+				items = (string)g.kk.ammx();
+			}
+			if (Conversions.ToBoolean(row[(string)g.kk.alzr()]))
+			{
+				object separator;
+				if (Operators.CompareString(items, "", false) != 0)
+				{
+					separator = g.kk.ypo();
+				}
+				else
+				{
+					separator = "";
+				}
+				items = items + Conversions.ToString(separator) + (string)g.kk.aoei();
+			}
+			if (Conversions.ToBoolean(row[(string)g.kk.alzs()]))
+			{
+				object separator2;
+				if (Operators.CompareString(items, "", false) != 0)
+				{
+					separator2 = g.kk.ypo();
+				}
+				else
+				{
+					separator2 = "";
+				}
+				items = items + Conversions.ToString(separator2) + (string)g.kk.aoej();
+			}
+			// A null remark becomes "", so the placeholder is removed rather than left in the
+			// output.
+			remarks = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.alzq()])) ? "" : Conversions.ToString(row[(string)g.kk.alzq()]));
+			template = template.Replace((string)g.kk.aoek(), items);
+			template = template.Replace((string)g.kk.aoel(), remarks);
+			this.a(ref template, this.mxp, examId);
+			return template;
+		}
+
+		private string c(int examId, DataRow row)
+		{
+			string template = "";
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			DataTable dataTable;
+			try
+			{
+				dataTable = new DataTable();
+				adapter.Fill(dataTable);
+				template = Conversions.ToString(dataTable.Rows[0][(string)g.kk.anvn()]);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			template = wvf(template);
+			// Null columns become "", so the label prefix is still printed with nothing after it.
+			string firstValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.ackz()])) ? "" : Conversions.ToString(row[(string)g.kk.ackz()]));
+			string secondValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.aclb()])) ? "" : Conversions.ToString(row[(string)g.kk.aclb()]));
+			string thirdValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.aclc()])) ? "" : Conversions.ToString(row[(string)g.kk.aclc()]));
+			template = template.Replace((string)g.kk.ahjr(), (string)g.kk.aoea());
+			template = template.Replace((string)g.kk.aoeb(), (string)g.kk.aoec() + firstValue);
+			template = template.Replace((string)g.kk.anvq(), (string)g.kk.aoed() + secondValue);
+			template = template.Replace((string)g.kk.aoee(), (string)g.kk.aoef() + thirdValue);
+			this.a(ref template, this.mxp, examId);
+			return template;
+		}
+
+		/// <summary>
+		/// Actions are matched with a binary, case-sensitive comparison against the four action
+		/// fields. An action matching none of them does nothing. The other dispatchers in this file
+		/// follow the same rule.
+		/// </summary>
+		private void wva(string action, int examId)
+		{
+			if (Operators.CompareString(action, this.mxi, false) == 0)
+			{
+				wa(examId);
+			}
+			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			{
+				ww(examId);
+			}
+			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			{
+				w9(examId);
+			}
+			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			{
+				wx(examId);
+			}
+		}
+
+		private void ww(int examId)
+		{
+			wvk((string)g.kk.anqn(), examId);
+		}
+
+		private void w9(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			// The record check runs only after the licence check passes. On failure the message
+			// comes back from a(...) and is shown, then wsh() runs and nothing is printed.
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqo(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			// wqd() runs before the exam id is passed on, so it is called only once the check
+			// above has passed.
+			wqd();
+			__n1df697c51d78b5ec8221f245(examId);
+		}
+
+		private void wx(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqm(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			string title = (string)g.kk.anqn();
+			string kind = (string)g.kk.ahiq();
+			// The same title string is passed here and to wvk in ww, so both paths for this exam
+			// use one caption.
+			this.w(title, kind, examId);
+		}
+
+		private string wvl(int examId)
+		{
+			DataTable dataTable = new DataTable();
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.Q);
+			try
+			{
+				adapter.Fill(dataTable);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			string result;
+			// No record gives "", and the template query is skipped.
+			if (dataTable.Rows.Count == 0)
+			{
+				result = "";
+			}
+			else
+			{
+				string template = "";
+				SqlDataAdapter templateAdapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+				DataTable templateTable;
+				try
+				{
+					templateTable = new DataTable();
+					templateAdapter.Fill(templateTable);
+					template = Conversions.ToString(templateTable.Rows[0][(string)g.kk.anvn()]);
+				}
+				finally
+				{
+					if (templateAdapter != null)
+					{
+						((IDisposable)templateAdapter).Dispose();
+					}
+				}
+				template = wvf(template);
+				DataRow row = dataTable.Rows[0];
+				string firstValue = "";
+				string secondValue = "";
+				string thirdValue = "";
+				firstValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.amac()])) ? "" : Conversions.ToString(row[(string)g.kk.amac()]));
+				secondValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.amae()])) ? "" : Conversions.ToString(row[(string)g.kk.amae()]));
+				thirdValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.amag()])) ? "" : Conversions.ToString(row[(string)g.kk.amag()]));
+				template = template.Replace((string)g.kk.anvo(), firstValue);
+				// The value picks which placeholder is filled. A value shorter than 5 characters,
+				// such as "12.3" (4 characters), goes into one placeholder. Anything of 5 or more
+				// characters, such as "120.5", replaces a different placeholder with a prefix
+				// added.
+				if (secondValue.Length < 5)
+				{
+					template = template.Replace((string)g.kk.anvp(), secondValue);
+				}
+				else
+				{
+					template = template.Replace((string)g.kk.anvq(), (string)g.kk.anvr() + secondValue);
+				}
+				template = template.Replace((string)g.kk.anvs(), thirdValue);
+				this.a(ref template, this.mxq, examId);
+				result = template;
+			}
+			return result;
+		}
+
+		private void wvd(string action, int examId)
+		{
+			if (Operators.CompareString(action, this.mxi, false) == 0)
+			{
+				wc(examId);
+			}
+			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			{
+				wg(examId);
+			}
+			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			{
+				wF(examId);
+			}
+			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			{
+				wb(examId);
+			}
+		}
+
+		private void wc(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			this.mvl = examId;
+			wqi();
+			// The lookup reads the cached table filled by wqi(), so wqi() must run first. The
+			// dialog opens only when a row matches the id.
+			DataRow[] rows = this.mvk.Select((string)g.kk.anql() + Conversions.ToString(this.mvl));
+			if (rows.Length > 0)
+			{
+				string printType = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(rows[0][(string)g.kk.aher()])) ? "" : Conversions.ToString(rows[0][(string)g.kk.aher()]));
+				FormPrintSettingCertificate formPrintSettingCertificate = new FormPrintSettingCertificate(FormPrintSettingCertificate.NEKOKENSA, printType, false);
+				formPrintSettingCertificate.ShowDialog(this);
+			}
+		}
+
+		private void wg(int examId)
+		{
+			wvk((string)g.kk.anqj(), examId);
+		}
+
+		private void wF(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqk(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			wqi();
+			// [0] throws if no row matches. This relies on the preceding a(...) check and wqi()
+			// reload having confirmed that the record exists.
+			this.W(this.mvk.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
+		}
+
+		private void wb(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqi(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			string title = (string)g.kk.anqj();
+			string kind = (string)g.kk.ahjr();
+			this.w(title, kind, examId);
+		}
+
+		/// <summary>
+		/// The template is read once, and each id gets its own block in list order. An empty list
+		/// still queries the template and returns "".
+		/// </summary>
+		private string w(List<int> ids)
+		{
+			StringBuilder builder = new StringBuilder();
+			string template = "";
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aody() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			DataTable dataTable;
+			try
+			{
+				dataTable = new DataTable();
+				adapter.Fill(dataTable);
+				template = Conversions.ToString(dataTable.Rows[0][(string)g.kk.anvm()]);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			template = wvf(template);
+			for (int i = 0; i < ids.Count; i++)
+			{
+				int examId = ids[i];
+				// mxr selects the first table branch in w(int, string, string).
+				builder.Append(this.w(examId, this.mxr, template));
+			}
+			return builder.ToString();
+		}
+
+		private void wvg(string action, int examId)
+		{
+			if (Operators.CompareString(action, this.mxi, false) == 0)
+			{
+				wQ(examId);
+			}
+			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			{
+				w7(examId);
+			}
+			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			{
+				wW(examId);
+			}
+			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			{
+				wh(examId);
+			}
+		}
+
+		private void wQ(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			// The first argument picks the exam type, 0 here and 1 in we, and the dialog uses it
+			// with the same examId.
+			DialogPrintSettingCertiNyoBen dialogPrintSettingCertiNyoBen = new DialogPrintSettingCertiNyoBen(0, examId);
+			dialogPrintSettingCertiNyoBen.ShowDialog(this);
+		}
+
+		private void w7(int examId)
+		{
+			wvk((string)g.kk.anqg(), examId);
+		}
+
+		private void wW(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqh(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			wqo();
+			T(examId);
+		}
+
+		private void wh(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqf(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			string title = (string)g.kk.anqg();
+			string kind = (string)g.kk.amlz();
+			this.w(title, kind, examId);
+		}
+
+		private string nak(List<int> ids)
+		{
+			StringBuilder builder = new StringBuilder();
+			string template = "";
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aody() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			DataTable dataTable;
+			try
+			{
+				dataTable = new DataTable();
+				adapter.Fill(dataTable);
+				template = Conversions.ToString(dataTable.Rows[0][(string)g.kk.anvm()]);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			template = wvf(template);
+			for (int i = 0; i < ids.Count; i++)
+			{
+				int examId = ids[i];
+				// mxs selects the second table branch in w(int, string, string).
+				builder.Append(this.w(examId, this.mxs, template));
+			}
+			return builder.ToString();
+		}
+
+		private void wvi(string action, int examId)
+		{
+			if (Operators.CompareString(action, this.mxi, false) == 0)
+			{
+				we(examId);
+			}
+			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			{
+				w8(examId);
+			}
+			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			{
+				wv(examId);
+			}
+			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			{
+				wG(examId);
+			}
+		}
+
+		private void we(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			DialogPrintSettingCertiNyoBen dialogPrintSettingCertiNyoBen = new DialogPrintSettingCertiNyoBen(1, examId);
+			dialogPrintSettingCertiNyoBen.ShowDialog(this);
+		}
+
+		private void w8(int examId)
+		{
+			wvk((string)g.kk.anqd(), examId);
+		}
+
+		private void wv(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqe(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			wqq();
+			this.O(examId);
+		}
+
+		private void wG(int examId)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!this.a(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
+			{
+				MessageBox.Show(message, (string)g.kk.anqc(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			string title = (string)g.kk.anqd();
+			string kind = (string)g.kk.amlv();
+			this.w(title, kind, examId);
+		}
+
+		/// <summary>
+		/// Fills one certificate block for a single exam from a shared template. The kind decides
+		/// which table is read and which title and judgement are used. A kind matching neither mxr
+		/// nor mxs reads no record and gets a fixed title and judgement. Strings are immutable, so
+		/// the caller's template is left unchanged and can be reused for every id.
+		/// </summary>
+		private string w(int examId, string kind, string template)
+		{
+			DataTable dataTable = new DataTable();
+			string title = "";
+			string judgement = "";
+			string[] query;
+			if (Operators.CompareString(kind, this.mxr, false) == 0)
+			{
+				title = (string)g.kk.amlz();
+				query = new string[5]
+				{
+					(string)g.kk.ypv(),
+					global::w.ac.TBL_NYO_EXAM,
+					(string)g.kk.anyf(),
+					Conversions.ToString(examId),
+					(string)g.kk.yqa()
+				};
+				SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(query), global::w.ac.Q);
+				try
+				{
+					adapter.Fill(dataTable);
+				}
+				finally
+				{
+					if (adapter != null)
+					{
+						((IDisposable)adapter).Dispose();
+					}
+				}
+				// An id with no matching record gives an empty block, so the combined output
+				// simply leaves that exam out.
+				if (dataTable.Rows.Count == 0)
+				{
+					return "";
+				}
+				// A null flag gives an empty judgement rather than a false one, so an unset result
+				// is not printed as a negative.
+				if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(dataTable.Rows[0][(string)g.kk.acnd()])))
+				{
+					object value;
+					if (!Conversions.ToBoolean(dataTable.Rows[0][(string)g.kk.acnd()]))
+					{
+						value = g.kk.alzf();
+					}
+					else
+					{
+						value = g.kk.alzg();
+					}
+					judgement = (string)value;
+				}
+				else
+				{
+					judgement = "";
+				}
+			}
+			else if (Operators.CompareString(kind, this.mxs, false) == 0)
+			{
+				title = (string)g.kk.amlv();
+				query = new string[5]
+				{
+					(string)g.kk.ypv(),
+					global::w.ac.TBL_BEN_EXAM,
+					(string)g.kk.anyg(),
+					Conversions.ToString(examId),
+					(string)g.kk.yqa()
+				};
+				SqlDataAdapter adapter2 = new SqlDataAdapter(string.Concat(query), global::w.ac.Q);
+				try
+				{
+					adapter2.Fill(dataTable);
+				}
+				finally
+				{
+					if (adapter2 != null)
+					{
+						((IDisposable)adapter2).Dispose();
+					}
+				}
+				if (dataTable.Rows.Count == 0)
+				{
+					return "";
+				}
+				object value2;
+				if (!Conversions.ToBoolean(dataTable.Rows[0][(string)g.kk.alze()]))
+				{
+					value2 = g.kk.alzf();
+				}
+				else
+				{
+					value2 = g.kk.alzg();
+				}
+				judgement = (string)value2;
+			}
+			else
+			{
+				title = (string)g.kk.yya();
+				judgement = (string)g.kk.anuz();
+			}
+			template = template.Replace((string)g.kk.anva(), title);
+			template = template.Replace((string)g.kk.anvb(), judgement);
+			this.a(ref template, kind, examId);
+			return template;
+		}
+
+		/// <summary>
+		/// Builds one combined certificate from the selected keys. Each key is split on a separator
+		/// and element [1] is taken as the id, so a key that contains a type marker but no
+		/// separator throws. Blocks are appended in a fixed order: first, second and third groups,
+		/// then the single exam.
+		/// </summary>
+		private string nak(List<string> keys)
+		{
+			string template = "";
+			if (keys.Count == 0)
+			{
+				return "";
+			}
+			List<int> firstIds = new List<int>();
+			List<int> secondIds = new List<int>();
+			List<int> thirdIds = new List<int>();
+			// -1 marks "no single exam selected"; the check further down relies on this sentinel.
+			int singleId = -1;
+			for (int i = 0; i < keys.Count; i++)
+			{
+				if (keys[i].Contains((string)g.kk.amzf()))
+				{
+					firstIds.Add(Conversions.ToInteger(Strings.Split(keys[i], (string)g.kk.zae(), -1, CompareMethod.Binary)[1]));
+				}
+			}
+			// Lists of one id skip the reordering helper, because there is nothing to reorder.
+			if (firstIds.Count > 1)
+			{
+				firstIds = this.wvw(firstIds);
+			}
+			for (int i = 0; i < keys.Count; i++)
+			{
+				if (keys[i].Contains((string)g.kk.anup()))
+				{
+					secondIds.Add(Conversions.ToInteger(Strings.Split(keys[i], (string)g.kk.zae(), -1, CompareMethod.Binary)[1]));
+				}
+			}
+			if (secondIds.Count > 1)
+			{
+				secondIds = this.wvy(secondIds);
+			}
+			for (int i = 0; i < keys.Count; i++)
+			{
+				if (keys[i].Contains((string)g.kk.anuq()))
+				{
+					thirdIds.Add(Conversions.ToInteger(Strings.Split(keys[i], (string)g.kk.zae(), -1, CompareMethod.Binary)[1]));
+				}
+			}
+			if (thirdIds.Count > 1)
+			{
+				thirdIds = this.x(thirdIds);
+			}
+			for (int i = 0; i < keys.Count; i++)
+			{
+				if (keys[i].Contains((string)g.kk.anur()))
+				{
+					singleId = Conversions.ToInteger(Strings.Split(keys[i], (string)g.kk.zae(), -1, CompareMethod.Binary)[1]);
+					// Only the first matching key is used; any later key of the same type is
+					// ignored.
+					break;
+				}
+			}
+			// Returning here avoids two template queries when no key matched any known type.
+			if (firstIds.Count == 0 && secondIds.Count == 0 && thirdIds.Count == 0 && singleId == -1)
+			{
+				return "";
+			}
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodw() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			try
+			{
+				DataTable dataTable = new DataTable();
+				adapter.Fill(dataTable);
+				// Rows[0] throws if the template table is empty. The same holds for every template
+				// lookup in this file.
+				template = Conversions.ToString(dataTable.Rows[0][(string)g.kk.anus()]);
+			}
+			finally
+			{
+				if (adapter != null)
+				{
+					((IDisposable)adapter).Dispose();
+				}
+			}
+			template = wvf(template);
+			StringBuilder body = new StringBuilder();
+			string itemTemplate = "";
+			SqlDataAdapter itemAdapter = new SqlDataAdapter((string)g.kk.aodx() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			try
+			{
+				DataTable itemTable = new DataTable();
+				itemAdapter.Fill(itemTable);
+				itemTemplate = Conversions.ToString(itemTable.Rows[0][(string)g.kk.anuv()]);
+			}
+			finally
+			{
+				if (itemAdapter != null)
+				{
+					((IDisposable)itemAdapter).Dispose();
+				}
+			}
+			// The outer template and the per-item template are loaded separately. Every group
+			// fills the item template, and the joined result replaces one placeholder in the outer
+			// template.
+			itemTemplate = wvf(itemTemplate);
+			if (firstIds.Count > 0)
+			{
+				body.Append(this.a(firstIds, itemTemplate));
+			}
+			if (secondIds.Count > 0)
+			{
+				body.Append(this.w(secondIds, itemTemplate));
+			}
+			if (thirdIds.Count > 0)
+			{
+				body.Append(nak(thirdIds, itemTemplate));
+			}
+			if (singleId != -1)
+			{
+				body.Append(this.wvn(singleId));
+			}
+			template = template.Replace((string)g.kk.anuw(), body.ToString());
+			return template;
+		}
+
+		/// <summary>
+		/// Concatenates one block per id in list order. An empty list gives "".
+		/// </summary>
+		private string a(List<int> ids, string template)
+		{
+			StringBuilder builder = new StringBuilder();
+			for (int i = 0; i < ids.Count; i++)
+			{
+				int examId = ids[i];
+				builder.Append(this.wuu(examId, template));
+			}
+			return builder.ToString();
+		}
+	}
+}

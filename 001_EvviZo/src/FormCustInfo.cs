@@ -1,0 +1,710 @@
+using C1.Win.C1FlexGrid;
+using C1.Win.C1Report;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using Newtone.ImageKit.Win.ImageKit;
+using PCKLibrary;
+using PCK_WaitFormLibrary;
+using Peaks;
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Diagnostics;
+using System.Drawing;
+using System.Runtime.CompilerServices;
+using System.Text;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class FormCustInfo : Form
+	{
+		private DialogPetRegisterEdit _frm_pet_add;
+
+		private DialogPetRegisterEdit _frm_pet_edit;
+
+		private DialogPetExcludeMove _frm_pet_exclude_move;
+
+		private DialogCustRegisterEdit _frm_cust_petsplit;
+
+		private DialogPetRegisterEdit frm_pet_add
+		{
+			get
+			{
+				return _frm_pet_add;
+			}
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set
+			{
+				_frm_pet_add = value;
+			}
+		}
+
+		private DialogPetRegisterEdit frm_pet_edit
+		{
+			get
+			{
+				return _frm_pet_edit;
+			}
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set
+			{
+				_frm_pet_edit = value;
+			}
+		}
+
+		private DialogPetExcludeMove frm_pet_exclude_move
+		{
+			get
+			{
+				return _frm_pet_exclude_move;
+			}
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set
+			{
+				_frm_pet_exclude_move = value;
+			}
+		}
+
+		private DialogCustRegisterEdit frm_cust_petsplit
+		{
+			get
+			{
+				return _frm_cust_petsplit;
+			}
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set
+			{
+				_frm_cust_petsplit = value;
+			}
+		}
+
+		public event FormHidingEventHandler FormHiding;
+
+		private bool CheckDBServer()
+		{
+			StringBuilder stringBuilder = new StringBuilder();
+			stringBuilder.Append(Strings.vbCrLf + "〔ご注意〕" + Strings.vbCrLf);
+			bool result;
+			try
+			{
+				global::w.ag.ConnectTest();
+				global::w.ag.QueryTest();
+				global::w.ag.GetDataSetFromHD_TopOne();
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception ex2 = ex;
+				SqlException ex3 = ex2 as SqlException;
+				if (ex3 != null)
+				{
+					stringBuilder.Append(Strings.vbCrLf + "データベースサーバを使用することはできません。" + Strings.vbCrLf);
+					stringBuilder.Append("エラー番号: " + Conversions.ToString(ex3.Number) + Strings.vbCrLf);
+				}
+				else
+				{
+					stringBuilder.Append(Strings.vbCrLf + "データベースサーバのパスワードが適切でない恐れがあります。" + Strings.vbCrLf);
+				}
+				stringBuilder.Append(Strings.vbCrLf + "本アプリケーションは起動時に利用環境の確認とデータベースの読み込みを行います。" + Strings.vbCrLf + "エラー内容:" + Strings.vbCrLf);
+				stringBuilder.Append(ex2.Message + Strings.vbCrLf + ex2.StackTrace);
+				global::w.e.WriteErrorLog(stringBuilder.ToString());
+				MessageBox.Show("予期しないエラーが発生しました。" + Strings.vbCrLf + "エラー内容を参照しErrorLog.txtの解析・修復を行うか、弊社カスタマーセンターにお問い合わせ下さい。" + Strings.vbCrLf + "エラー内容: " + ex2.Message, "起動エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				My.MyProject.Forms.MDIParentStart.FormEnd = true;
+				My.MyProject.Forms.MDIParentStart.Close();
+				result = false;
+				ProjectData.ClearProjectError();
+				return result;
+			}
+			result = true;
+			return result;
+		}
+
+		private void FormCustInfo_FormClosing(object sender, FormClosingEventArgs e)
+		{
+		}
+
+		private void SetLabelCaption(Label o)
+		{
+			o.Font = new Font(o.Font.FontFamily, o.Font.Size + 1f);
+		}
+
+		private void SetLabelCaption(LabelEx o)
+		{
+			o.Font = new Font(o.Font.FontFamily, o.Font.Size + 1f);
+		}
+
+		private void SetImageButtonStyle_S(Button o)
+		{
+			Bitmap bitmap = checked(new Bitmap((int)Math.Round(unchecked((double)o.Image.Height * MDIParentStart.APPSIZE)), (int)Math.Round(unchecked((double)o.Image.Width * MDIParentStart.APPSIZE))));
+			using (Graphics graphics = Graphics.FromImage(bitmap))
+			{
+				using (Image image = (Image)o.Image.Clone())
+				{
+					checked
+					{
+						graphics.DrawImage(image, 1, 1, (int)Math.Round(unchecked((double)o.Image.Height * MDIParentStart.APPSIZE)) - 3, (int)Math.Round(unchecked((double)o.Image.Width * MDIParentStart.APPSIZE)) - 3);
+					}
+				}
+			}
+			o.Image = bitmap;
+		}
+
+		private void mIntroImgBox_Click(object sender, EventArgs e)
+		{
+			global::w.e.Sleep();
+			HideForm();
+			My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			MDIParentStart_Client_SizeChanged(RuntimeHelpers.GetObjectValue(sender), e);
+		}
+
+		private void SetToolTip_CustSearch()
+		{
+			nqs = new ToolTip(nck);
+			nqs.InitialDelay = 500;
+			nqs.ReshowDelay = 100;
+			nqs.AutoPopDelay = 5000;
+			nqs.ShowAlways = true;
+		}
+
+		private void SetToolTip_HeaderSza()
+		{
+			nqw = new ToolTip(nck);
+			nqw.InitialDelay = 500;
+			nqw.ReshowDelay = 100;
+			nqw.AutoPopDelay = 5000;
+			nqw.ShowAlways = true;
+		}
+
+		internal bool CheckCustNo()
+		{
+			bool flag = false;
+			bool result;
+			if (global::w.ag.z())
+			{
+				try
+				{
+					DataTable dataTable = new DataTable();
+					SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+					checked
+					{
+						try
+						{
+							sqlConnection.Open();
+							SqlCommand sqlCommand = sqlConnection.CreateCommand();
+							sqlCommand.CommandText = "SELECT * FROM [" + global::w.ac.TBL_CUSTDATA + "] WHERE TRY_CAST(" + global::g.kk.aauf() + " AS INT) is not null and (cust_no_int = (SELECT MAX(CAST(" + global::g.kk.aauf() + " AS INT)) FROM " + global::w.ac.TBL_CUSTDATA + ") )";
+							dataTable.Load(sqlCommand.ExecuteReader());
+						}
+						finally
+						{
+							((IDisposable)sqlConnection).Dispose();
+						}
+						if (dataTable.Rows.Count > 0)
+						{
+							int num = Conversions.ToInteger(dataTable.Rows[0][(string)global::g.kk.aauf()]);
+							if (global::w.ag.GetCustNoDigit() == 5)
+							{
+								flag = (num < 99999);
+							}
+							else
+							{
+								flag = (num < 999999);
+							}
+						}
+						else
+						{
+							flag = true;
+						}
+					}
+				}
+				catch (Exception ex)
+				{
+					ProjectData.SetProjectError(ex);
+					Exception ex2 = ex;
+					MessageBox.Show("データベースとの接続に失敗しました。" + Strings.vbCrLf + ex2.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					result = false;
+					ProjectData.ClearProjectError();
+					return result;
+				}
+			}
+			else
+			{
+				flag = true;
+			}
+			if (!flag)
+			{
+				string text = "カルテ番号の入力可能桁数が上限に達しました。番号の桁数上限は";
+				string str;
+				if (global::w.ag.GetCustNoDigit() != 5)
+				{
+					str = "999999";
+				}
+				else
+				{
+					str = "99999";
+				}
+				text = text + str + "です。";
+				MessageBox.Show(text, "お知らせ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+			}
+			result = flag;
+			return result;
+		}
+
+		private void mLblSearchCusts_Click(object sender, EventArgs e)
+		{
+			SearchCusts();
+		}
+
+		private void mLblCustRegister_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void FormCustDetail_FormClosing(object sender, FormClosingEventArgs e)
+		{
+			DialogCustRegisterEdit dialogCustRegisterEdit = (DialogCustRegisterEdit)sender;
+			m_pos_dialog = dialogCustRegisterEdit.Location;
+			if (dialogCustRegisterEdit.is_registered)
+			{
+				nqt = dialogCustRegisterEdit.bbp;
+				nqt.E = DateAndTime.Now.ToString((string)global::g.kk.zfl());
+				SetReportFileName(nqt);
+				UpdateCustsInfo(nqt);
+				SetCustDetail(nqt.mf);
+				HideAllButtonsCustDetail();
+				Application.DoEvents();
+				global::w.e.Sleep(100L);
+			}
+			else if (global::w.e.IsCustEmpty())
+			{
+				dialogCustRegisterEdit.Hide();
+				My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+				MDIParentStart_Client_SizeChanged(null, null);
+			}
+		}
+
+		private void SetMenuEvents()
+		{
+		}
+
+		private void mLblPetAdd_Click()
+		{
+			frm_pet_add = new DialogPetRegisterEdit(nqv, nqt, DialogPetRegisterEdit.MODE_ADD, m_pos_dialog, -1);
+			frm_pet_add.ShowDialog(this);
+		}
+
+		private void mLblPetEdit_Click(object sender, EventArgs e)
+		{
+			HideForm();
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			if (global::w.ag.IsUseVitaCR() && global::w.e.GetVitaCR_VFile_Sex(nqu.aat) == 0)
+			{
+				MessageBox.Show("ビータ画像データ取り込みをご利用の場合、登録済ペットの[オス/メス]情報の修正はご利用できません。", "ご注意", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+			}
+			else
+			{
+				if (global::w.e.ExistsCustNo(nqt.mf))
+				{
+					if (!CheckCustsIfNotExistsDB(nqt))
+					{
+						MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+						SetCustDetail(nqt.mf);
+						SetPetsDetail(nqt.mf);
+						return;
+					}
+				}
+				else
+				{
+					MessageBox.Show("このお客様情報は存在しません。リフレッシュを行います。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					if (global::w.e.IsCustEmpty())
+					{
+						mLblSearchCusts_Click_1();
+						HideAllButtonsCustDetail();
+						My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+						MDIParentStart_Client_SizeChanged(this, null);
+						return;
+					}
+					string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(nqt.mf);
+					SetCustDetail(custNo_OlderSameOrNewOne);
+					SetPetsDetail(custNo_OlderSameOrNewOne);
+					My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+					return;
+				}
+				frm_cust_edit = new DialogCustRegisterEdit(nqt);
+				frm_cust_edit.ShowDialog(this);
+			}
+		}
+
+		private void FormCustDetail_FormClosing1(object sender, FormClosingEventArgs e)
+		{
+			m_pos_dialog = frm_cust_edit.Location;
+			if (frm_cust_edit.is_edit)
+			{
+				if (CheckCustsIfNotExistsDB(frm_cust_edit.bbp))
+				{
+					nqt = frm_cust_edit.bbp;
+					nqt.E = DateTime.Now.ToString((string)global::g.kk.zfl());
+					if (!UpdateCustsInfo(nqt))
+					{
+						return;
+					}
+					UpdateSpecTable(nqt);
+					UpdateCustRelatedTables(nqt);
+					SetCustDetail(nqt.mf);
+					SetPetsDetail(nqt.mf);
+					RefreshCustList();
+					if (global::w.ag.IsUseCustFaceFile() && frm_cust_edit.is_face_edit)
+					{
+						SaveImageToServer(nqu.aao);
+					}
+					SetCustDetailEditLog(nqt.w);
+					SetPetDetailEditLog(nqu.w);
+					if (global::w.ag.IsUseCloudflare())
+					{
+						global::w.e.SyncOneCustomer(nqu.aao);
+					}
+					FlashLine(nqu.w, 2);
+					global::w.e.ShowNotice("顧客情報を再読み込みしました。");
+					return;
+				}
+				if (global::w.e.ExistsCustNo(nqt.mf))
+				{
+					MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					SetCustDetail(nqt.mf);
+					SetPetsDetail(nqt.mf);
+				}
+				else
+				{
+					MessageBox.Show("このお客様情報は存在しません。リフレッシュを行います。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(nqt.mf);
+					SetCustDetail(custNo_OlderSameOrNewOne);
+					SetPetsDetail(custNo_OlderSameOrNewOne);
+				}
+			}
+		}
+
+		private bool UpdateCustsInfo(w.a ds)
+		{
+			bool result = false;
+			checked
+			{
+				try
+				{
+					string text = MakeCmdUpdateCustsInfo(ds);
+					SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+					try
+					{
+						sqlConnection.Open();
+						SqlCommand sqlCommand = new SqlCommand(text, sqlConnection);
+						sqlCommand.ExecuteNonQuery();
+					}
+					finally
+					{
+						((IDisposable)sqlConnection).Dispose();
+					}
+					result = true;
+				}
+				catch (Exception ex)
+				{
+					ProjectData.SetProjectError(ex);
+					Exception ex2 = ex;
+					result = false;
+					MessageBox.Show("顧客情報の更新処理でエラーが発生しました。" + Strings.vbCrLf + ex2.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					ProjectData.ClearProjectError();
+				}
+				bool result3 = result;
+				return result3;
+			}
+		}
+
+		private void DeleteCustData(string arg)
+		{
+			string text = "DELETE FROM " + global::w.ac.TBL_CUSTDATA;
+			text = text + " WHERE " + global::g.kk.aasp() + " = @s";
+			text = text + " AND " + global::w.ac.TBL_CUSTDATA + "." + global::g.kk.wy() + " = @mf";
+			try
+			{
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				checked
+				{
+					try
+					{
+						SqlCommand sqlCommand = new SqlCommand(text, sqlConnection);
+						sqlCommand.Parameters.AddWithValue("@s", (object)nqt.s ?? "");
+						sqlCommand.Parameters.AddWithValue("@mf", (object)nqt.mf ?? "");
+						sqlConnection.Open();
+						sqlCommand.ExecuteNonQuery();
+						sqlConnection.Close();
+					}
+					finally
+					{
+						((IDisposable)sqlConnection).Dispose();
+					}
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception ex2 = ex;
+				MessageBox.Show(ex2.Message);
+				ProjectData.ClearProjectError();
+			}
+		}
+
+		private void UpdateSpecTable(w.a cs)
+		{
+			SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+			try
+			{
+				SqlCommand sqlCommand = sqlConnection.CreateCommand();
+				sqlConnection.Open();
+				string cmdText = "UPDATE " + global::w.ac.TBL_SPEC + " SET " + global::g.kk.amcy() + " = @x" + ", " + global::g.kk.xtr() + " = @mh" + " WHERE " + global::g.kk.agjk() + " = @mf" + " " + global::g.kk.aapp();
+				sqlCommand.CommandText = cmdText;
+				sqlCommand.Parameters.AddWithValue("@x", (object)cs.x ?? "");
+				sqlCommand.Parameters.AddWithValue("@mh", (object)cs.mh ?? "");
+				sqlCommand.Parameters.AddWithValue("@mf", (object)cs.mf ?? "");
+				try
+				{
+					sqlCommand.ExecuteNonQuery();
+				}
+				catch (Exception ex)
+				{
+					ProjectData.SetProjectError(ex);
+					ProjectData.ClearProjectError();
+				}
+				sqlConnection.Close();
+			}
+			finally
+			{
+				((IDisposable)sqlConnection).Dispose();
+			}
+		}
+
+		private void mLblPetExclude_Click(object sender, EventArgs e)
+		{
+			HideForm();
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			if (global::w.e.ExistsCustNo(nqt.mf))
+			{
+				if (!CheckCustsIfNotExistsDB(nqt))
+				{
+					MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					SetCustDetail(nqt.mf);
+					SetPetsDetail(nqt.mf);
+					return;
+				}
+			}
+			else
+			{
+				MessageBox.Show("このお客様情報は存在しません。リフレッシュを行います。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				if (global::w.e.IsCustEmpty())
+				{
+					mLblSearchCusts_Click_1();
+					HideAllButtonsCustDetail();
+					My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+					MDIParentStart_Client_SizeChanged(this, null);
+					return;
+				}
+				string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(nqt.mf);
+				SetCustDetail(custNo_OlderSameOrNewOne);
+				SetPetsDetail(custNo_OlderSameOrNewOne);
+				My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+				return;
+			}
+			DialogCustExcludeMove dialogCustExcludeMove = new DialogCustExcludeMove(nqt);
+			dialogCustExcludeMove.FormClosing += frm_pet_exclude_move_FormClosing;
+			dialogCustExcludeMove.ShowDialog(this);
+		}
+
+		private void frm_pet_exclude_move_FormClosing(object sender, FormClosingEventArgs e)
+		{
+			DialogCustExcludeMove dialogCustExcludeMove = (DialogCustExcludeMove)sender;
+			if (dialogCustExcludeMove.is_execluded)
+			{
+				dialogCustExcludeMove.Hide();
+				ReloadCustsAfterPetExclude(dialogCustExcludeMove.asu, nqv);
+				return;
+			}
+			if (dialogCustExcludeMove.is_moved)
+			{
+				dialogCustExcludeMove.Hide();
+				ReloadCustAfterPetMove(dialogCustExcludeMove.asu, dialogCustExcludeMove.cust_no_movedest, nqv, dialogCustExcludeMove.is_del_face);
+			}
+		}
+
+		private void SetPetsDetail(w.a cs, List<w.x> p)
+		{
+		}
+
+		private List<int> db_Monitored(int p_pet_no)
+		{
+			List<int> list = new List<int>();
+			SqlDataAdapter selectCommand = new SqlDataAdapter(string.Format("SELECT * FROM [{0}] WHERE " + global::g.kk.xtk() + " = '1' AND " + global::g.kk.xua() + " = '{1}'", global::w.ac.TBL_PETDATA, p_pet_no), global::w.ac.Q);
+			try
+			{
+				DataTable dataTable = new DataTable();
+				selectCommand.Fill(dataTable);
+				IEnumerator enumerator = dataTable.Rows.GetEnumerator();
+				try
+				{
+					while (enumerator.MoveNext())
+					{
+						DataRow dataRow = (DataRow)enumerator.Current;
+						list.Add(Conversions.ToInteger(dataRow[(string)global::g.kk.yha()]));
+					}
+				}
+				finally
+				{
+					if (enumerator is IDisposable)
+					{
+						(enumerator as IDisposable).Dispose();
+					}
+				}
+			}
+			finally
+			{
+				((IDisposable)selectCommand).Dispose();
+			}
+			return list;
+		}
+
+		private bool SaveAsTypeA(w.a cs, List<w.x> p, List<int> p_pet_monitored)
+		{
+			Dictionary<int, string[]> dictionary = new Dictionary<int, string[]>();
+			bool result;
+			if (global::w.ag.IsUseVitaCR_VFile())
+			{
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				try
+				{
+					sqlConnection.Open();
+					SqlCommand sqlCommand = sqlConnection.CreateCommand();
+					checked
+					{
+						for (int i = 0; i <= p.Count - 1; i++)
+						{
+							int pet_w = p[i].w;
+							DataTable dataTable = new DataTable();
+							try
+							{
+								string[] obj = new string[]
+								{
+									"SELECT * FROM ",
+									global::w.ac.TBL_SPEC,
+									" WHERE ",
+									(string)global::g.kk.ypz(),
+									" = '",
+									Conversions.ToString(pet_w),
+									"' ",
+									(string)global::g.kk.altf()
+								};
+								sqlCommand.CommandText = string.Concat(obj);
+								dataTable.Load(sqlCommand.ExecuteReader());
+								foreach (DataRow dataRow in dataTable.Rows)
+								{
+									int num2 = Conversions.ToInteger(dataRow[(string)global::g.kk.yhl()]);
+									string[] array = new string[]
+									{
+										Conversions.ToString(dataRow[(string)global::g.kk.yha()]),
+										Conversions.ToString(dataRow[(string)global::g.kk.yhm()]),
+										global::w.e.calcAge(num2)
+									};
+									dictionary.Add(num2, array);
+								}
+							}
+							finally
+							{
+								((IDisposable)dataTable).Dispose();
+							}
+						}
+					}
+				}
+				finally
+				{
+					((IDisposable)sqlConnection).Dispose();
+				}
+			}
+			DateTime dateTime = DateAndTime.Now;
+			string text = dateTime.ToString((string)global::g.kk.zfl());
+			string text2 = "";
+			text2 += global::w.e.MakeSql_WarningCustRec_Insert(p_pet_monitored);
+			text2 += MakeCmdUpdateSpecsInserts(p, text);
+			string s = text2 + string.Format((string)global::g.kk.amcr(), global::w.ac.TBL_CUSTDATA, cs.w, cs.mf, text);
+			try
+			{
+				SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.Q);
+				try
+				{
+					sqlConnection2.Open();
+					SqlCommand sqlCommand2 = sqlConnection2.CreateCommand();
+					sqlCommand2.Transaction = sqlConnection2.BeginTransaction();
+					sqlCommand2.CommandText = s;
+					sqlCommand2.ExecuteNonQuery();
+					sqlCommand2.Transaction.Commit();
+				}
+				finally
+				{
+					((IDisposable)sqlConnection2).Dispose();
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception ex2 = ex;
+				MessageBox.Show("飼い主IDの保存に失敗しました。", "飼い主IDの保存でエラーが発生" + Strings.vbCrLf + ex2.Message, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				result = false;
+				ProjectData.ClearProjectError();
+				return result;
+			}
+			if (global::w.ag.IsUseVitaCR_VFile())
+			{
+				foreach (KeyValuePair<int, string[]> current in dictionary)
+				{
+					int key = current.Key;
+					string[] value = current.Value;
+					int pet_no = Conversions.ToInteger(value[0]);
+					string pet_name = value[1];
+					string age_txt = value[2];
+					global::w.e.UpdateVitaCR_VFile_PetInf(pet_no, pet_name, key, (string)global::g.kk.akwa(), (string)global::g.kk.amcu(), (string)global::g.kk.aazf(), age_txt, "", decimal.Zero);
+				}
+			}
+			result = true;
+			return result;
+		}
+
+		private string MakeCmdUpdateSpecsInserts(List<w.x> p, string update_time)
+		{
+			string result;
+			if (p.Count == 0)
+			{
+				result = "";
+			}
+			else
+			{
+				StringBuilder stringBuilder = new StringBuilder();
+				foreach (w.x current in p)
+				{
+					int aam = current.aam;
+					int pet_w = current.w;
+					string aao = current.aao;
+					stringBuilder.Append(global::w.e.MakeCmdSpecInsert(aam, pet_w, aao));
+				}
+				string text = p[0].aao.Split(new char[]
+				{
+					'-'
+				})[0];
+				stringBuilder.Append(string.Format((string)global::g.kk.amco(), global::w.ac.TBL_SPEC_DETAIL, global::w.ac.TBL_SPEC, text));
+				stringBuilder.Append(string.Format((string)global::g.kk.amcp(), global::w.ac.TBL_SPEC, text));
+				result = stringBuilder.ToString();
+			}
+			return result;
+		}
+	}
+}

@@ -1,0 +1,947 @@
+using System;
+using global::w;
+using global::g;
+
+namespace EvviZo
+{
+    public partial class FormDM : System.Windows.Forms.Form
+    {
+        private object PrintReport(DialogPrintSettingDm setting, C1.C1Report.C1Report report, double offsetX, double offsetY)
+        {
+            bool printed = false;
+            string settingKey = ac.os;
+            string printerName = setting.c.Text;
+            IntPtr devMode = IntPtr.Zero;
+            {
+                try
+                {
+                    System.Drawing.Printing.PrintDocument document = report.Document;
+                    document.PrinterSettings.PrinterName = printerName;
+                    devMode = global::w.e.xgt(printerName, settingKey);
+                    if (devMode != IntPtr.Zero)
+                    {
+                        document.DefaultPageSettings.SetHdevmode(devMode);
+                        document.PrinterSettings.SetHdevmode(devMode);
+                    }
+                    else
+                    {
+                        System.Drawing.Printing.PrinterSettings printerSettings = document.DefaultPageSettings.PrinterSettings;
+                        {
+                            string paperName = setting.gjn;
+                            System.Collections.Generic.List<System.Drawing.Printing.PaperSize> paperSizes = new System.Collections.Generic.List<System.Drawing.Printing.PaperSize>();
+                            System.Collections.IEnumerator enumerator = default;
+                            try
+                            {
+                                enumerator = printerSettings.PaperSizes.GetEnumerator();
+                                while (enumerator.MoveNext())
+                                {
+                                    System.Drawing.Printing.PaperSize size = (System.Drawing.Printing.PaperSize)enumerator.Current;
+                                    paperSizes.Add(size);
+                                }
+                            }
+                            finally
+                            {
+                                if (enumerator is IDisposable)
+                                {
+                                    (enumerator as IDisposable).Dispose();
+                                }
+                            }
+                            int sizeFirst = 0;
+                            int sizeLast = (paperSizes.Count - 1);
+                            int sizeIndex = sizeFirst;
+                            for (; sizeIndex <= sizeLast; sizeIndex = (sizeIndex + 1))
+                            {
+                                System.Drawing.Printing.PaperSize paperSize = paperSizes[sizeIndex];
+                                if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(paperSize.PaperName, paperName, false) == 0)
+                                {
+                                    printerSettings.DefaultPageSettings.PaperSize = paperSize;
+                                    break;
+                                }
+                            }
+                            string sourceName = setting.gjq;
+                            int sourceFirst = 0;
+                            int sourceLast = (printerSettings.PaperSources.Count - 1);
+                            int sourceIndex = sourceFirst;
+                            for (; sourceIndex <= sourceLast; sourceIndex = (sourceIndex + 1))
+                            {
+                                if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(printerSettings.PaperSources[sourceIndex].SourceName, sourceName, false) == 0)
+                                {
+                                    printerSettings.DefaultPageSettings.PaperSource = printerSettings.PaperSources[sourceIndex];
+                                    break;
+                                }
+                            }
+                            printerSettings.DefaultPageSettings.Landscape = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(setting.gjo, (string)kk.abpn(), false) == 0);
+                            printerSettings.DefaultPageSettings.Color = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(setting.gjp, (string)kk.abpn(), false) == 0);
+                            document.DefaultPageSettings.PrinterSettings = printerSettings;
+                            document.PrinterSettings = printerSettings;
+                        }
+                    }
+                    System.Drawing.Printing.Margins margins = new System.Drawing.Printing.Margins(0, 0, 0, 0);
+                    document.DefaultPageSettings.Margins = margins;
+                    document.PrinterSettings.DefaultPageSettings.Margins = margins;
+                    document.Print();
+                    printed = true;
+                }
+                catch (Exception ex)
+                {
+                    printed = false;
+                    System.Windows.Forms.MessageBox.Show(kk.aemh() + ex.Message, (string)kk.aemi(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
+                }
+                finally
+                {
+                    if (devMode != IntPtr.Zero)
+                    {
+                        System.Runtime.InteropServices.Marshal.FreeHGlobal(devMode);
+                    }
+                }
+                this.Cursor = System.Windows.Forms.Cursors.Default;
+                object result = printed;
+                return result;
+            }
+        }
+        private void SetupByDmType()
+        {
+            switch (otq)
+            {
+                case DmType.Normal:
+                    {
+                        this.xam();
+                        break;
+                    }
+                case DmType.Filaria:
+                    {
+                        this.xah();
+                        break;
+                    }
+                case DmType.Vaccine:
+                    {
+                        this.xai();
+                        break;
+                    }
+                case DmType.Nomi:
+                    {
+                        this.xaj();
+                        break;
+                    }
+                case DmType.Kyoken:
+                    {
+                        this.xak();
+                        break;
+                    }
+                case DmType.KyokenIssueList:
+                    {
+                        break;
+                    }
+                // Do nothing
+                case DmType.PetKind:
+                    {
+                        this.xal();
+                        break;
+                    }
+                case DmType.Unpaid:
+                    {
+                        this.xap();
+                        break;
+                    }
+                case DmType.User1:
+                case DmType.User2:
+                case DmType.User3:
+                case DmType.User4:
+                case DmType.User5:
+                case DmType.FileImport:
+                case DmType.PickUp:
+                    {
+                        this.xas();
+                        break;
+                    }
+                case DmType.ListCustNo:
+                    {
+                        this.xaq();
+                        break;
+                    }
+                case DmType.ListKana:
+                    {
+                        this.xar();
+                        break;
+                    }
+            }
+        }
+        private void ApplyPostCardLayout(C1.C1Report.C1Report report, ref int contentsOffset)
+        {
+            // 郵便番号処理
+            ag.J();
+
+            report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwp()].Visible = ag.K();
+
+            if (ag.IsShowPostpaid())
+            {
+                report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwq()].Picture = ag.GetImgPostpaid();
+            }
+            else
+            {
+                report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwq()].Visible = false;
+            }
+
+            {
+                System.Drawing.Point offset = ag.GetOffset_PostCard_Postcode();
+                {
+                    C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.PageHeader];
+                    int index = 0;
+                    do
+                    {
+                        C1.C1Report.Field field = section.Fields[(kk.aivq() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString((index + 1)))];
+                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field = section.Fields[(kk.aivq() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString((index + 1)))];
+                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                        index = (index + 1);
+                    }
+                    while (!(index > 6));
+                }
+            }
+
+            //-> 宛名
+            {
+                System.Drawing.Point offset = ag.GetOffset_PostCard_AddrName();
+                {
+                    C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
+                    double topOffset = global::w.e.MmToTwips(offset.Y);
+                    double nameTopOffset = (topOffset);
+                    if (offset.Y <= -4)
+                    {
+                        nameTopOffset = (nameTopOffset + 50);
+                    }
+                    C1.C1Report.Field field = section.Fields[(string)kk.aivr()];
+                    field.Top = (field.Top + topOffset);
+                    field = section.Fields[(string)kk.aivs()];
+                    field.Top = (field.Top + nameTopOffset);
+                    field = section.Fields[(string)kk.aivr()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aivs()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                }
+            }
+
+            //->区切線
+            report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivt()].Visible = ag.IsShowDivideLine();
+
+            //-> 文
+            {
+                System.Drawing.Point offset = ag.GetOffset_PostCard_Contents();
+                {
+                    C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
+                    C1.C1Report.Field field = section.Fields[(string)kk.aivt()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aivt()];
+                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                    field = section.Fields[(string)kk.aeql()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aeql()];
+                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                    field = section.Fields[(string)kk.aivu()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aivu()];
+                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                    field = section.Fields[(string)kk.aivv()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aivv()];
+                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                    field = section.Fields[(string)kk.aivp()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aivp()];
+                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                    field = section.Fields[(string)kk.aivw()];
+                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field = section.Fields[(string)kk.aivw()];
+                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                    if (offset.Y > 0)
+                    {
+                        contentsOffset = (contentsOffset + offset.Y);
+                    }
+                }
+            }
+
+            //-> ロゴ画像
+            if (ag.IsShowClinicName_PostCard())
+            {
+                {
+                    System.Drawing.Point offset = ag.GetOffset_PostCard_ClinicLogo();
+                    {
+                        C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
+                        C1.C1Report.Field field = section.Fields[(string)kk.aiwr()];
+                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field = section.Fields[(string)kk.aiwr()];
+                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                        field = section.Fields[(string)kk.aiws()];
+                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field = section.Fields[(string)kk.aiws()];
+                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+
+                        field = section.Fields[(string)kk.ahxb()];
+                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field = section.Fields[(string)kk.ahxb()];
+                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    }
+                }
+            }
+            else
+            {
+                // 非表示
+                {
+                    C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
+                    section.Fields[(string)kk.aiwr()].Visible = false;
+                    section.Fields[(string)kk.aiws()].Visible = false;
+                    section.Fields[(string)kk.ahxb()].Visible = false;
+                }
+            }
+        }
+        private void SetHeadingPhrase(C1.C1Report.C1Report report)
+        {
+            string heading = "";
+            // 返却文字列
+            {
+                switch (otq)
+                {
+                    case DmType.Normal:
+                    case DmType.Unpaid:
+                    case DmType.ListCustNo:
+                    case DmType.ListKana:
+                        {
+                            // 見出し
+                            report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivp()].Calculated = false;
+                            heading = "";
+                            break;
+                        }
+                    case DmType.Filaria:
+                        {
+                            object kind = our.Rows[0][(string)kk.aisz()];
+                            // 犬フィラリア(.Equalsでは「Object型は許可されていない」エラー)
+                            if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aitr(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aits(), false)))
+                            {
+                                // 錠剤、バトラー
+                                heading = (string)kk.aiwk();
+                                // かしら
+                            }
+                            else
+                            {
+                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(our.Rows[0][(string)kk.aekc()]);
+                                heading = (string)((content.Contains((string)kk.aitm())) ? kk.aiwl() : kk.xua());
+                            }
+                            break;
+                        }
+                    case DmType.Vaccine:
+                        {
+                            // ワクチン
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
+                            {
+                                heading = (string)kk.aiwk();
+                                // かしら
+                            }
+                            else
+                            {
+                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(our.Rows[0][(string)kk.aekc()]);
+                                heading = (string)((content.Contains((string)kk.aitm())) ? kk.aiwl() : kk.xua());
+                            }
+                            break;
+                        }
+                    case DmType.Nomi:
+                        {
+                            // ノミ
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
+                            {
+                                heading = (string)kk.aiwk();
+                                // かしら
+                            }
+                            else
+                            {
+                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(our.Rows[0][(string)kk.aekc()]);
+                                heading = (string)((content.Contains((string)kk.aitm())) ? kk.aiwl() : kk.xua());
+                            }
+                            break;
+                        }
+                    case DmType.Kyoken:
+                    case DmType.KyokenIssueList:
+                        {
+                            //狂犬
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
+                            {
+                                heading = (string)kk.aiwm();
+                                // 健康
+                            }
+                            else
+                            {
+                                heading = (string)kk.aiwk();
+                                // かしら
+                            }
+                            break;
+                        }
+                    case DmType.PetKind:
+                        {
+                            //混合
+                            string[] kinds = ag.c();
+                            object kind = our.Rows[0][(string)kk.aisz()];
+                            if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
+                            {
+                                heading = (string)kk.aiwn();
+                            }
+                            else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[0], false))
+                            {
+                                heading = kk.xua() + ag.c()[0] + kk.aiwo();
+                            }
+                            else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[1], false))
+                            {
+                                heading = kk.xua() + ag.c()[1] + kk.aiwo();
+                            }
+                            break;
+                        }
+                    case DmType.User1:
+                        {
+                            break;
+                        }
+                    case DmType.User2:
+                        {
+                            break;
+                        }
+                    case DmType.User3:
+                        {
+                            break;
+                        }
+                    case DmType.User4:
+                        {
+                            break;
+                        }
+                    case DmType.User5:
+                        {
+                            break;
+                        }
+                }
+                
+                report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivp()].Text = heading;
+            }
+        }
+        private void SetBodyText(ref C1.C1Report.C1Report report, string text)
+        {
+            {
+                C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
+                section.Fields[(string)kk.aivw()].Calculated = true;
+                text = text.Replace((string)kk.aiwd(), (string)kk.aiwe());
+                switch (otq)
+                {
+                    case DmType.Normal:
+                    case DmType.Unpaid:
+                    case DmType.ListCustNo:
+                    case DmType.ListKana:
+                        {
+                            text = text.Replace((string)kk.aiwf(), "");
+                            break;
+                        }
+                    case DmType.Filaria:
+                        {
+                            object kind = our.Rows[0][(string)kk.aisz()];
+                            // 犬フィラリア(.Equalsでは「Object型は許可されていない」エラー)
+                            if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aitr(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aits(), false)))
+                            {
+                                // 錠剤、バトラー
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
+                                // あき
+                            }
+                            else
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwh());
+                            }
+                            break;
+                        }
+                    case DmType.Vaccine:
+                        {
+                            // ワクチン
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
+                                // あき
+                            }
+                            else
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwh());
+                            }
+                            break;
+                        }
+                    case DmType.Nomi:
+                        {
+                            // ノミ
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
+                                // あき
+                            }
+                            else
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwh());
+                            }
+                            break;
+                        }
+                    case DmType.Kyoken:
+                    case DmType.KyokenIssueList:
+                        {
+                            //狂犬
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwi());
+                                // お待たせしています
+                            }
+                            else
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
+                                // あき
+                            }
+                            break;
+                        }
+                    case DmType.PetKind:
+                        {
+                            //混合
+                            string[] kinds = ag.x();
+                            object kind = our.Rows[0][(string)kk.aisz()];
+                            if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwj());
+                                // つづけて
+                            }
+                            else if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kinds[0], false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kinds[1], false)))
+                            {
+                                text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
+                                // あき
+                            }
+                            break;
+                        }
+                    case DmType.User1:
+                        {
+                            break;
+                        }
+                    case DmType.User2:
+                        {
+                            break;
+                        }
+                    case DmType.User3:
+                        {
+                            break;
+                        }
+                    case DmType.User4:
+                        {
+                            break;
+                        }
+                    case DmType.User5:
+                        {
+                            break;
+                        }
+                }
+                
+                text = kk.xua() + text + kk.xua();
+                section.Fields[(string)kk.aivw()].Text = text;
+            }
+        }
+        private void SetHeadingText(C1.C1Report.C1Report report)
+        {
+            string heading = "";
+            // 返却文字列
+            {
+                switch (otq)
+                {
+                    case DmType.Normal:
+                    case DmType.Unpaid:
+                    case DmType.ListCustNo:
+                    case DmType.ListKana:
+                        {
+                            // 見出し
+                            report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivp()].Calculated = false;
+                            heading = "";
+                            break;
+                        }
+                    case DmType.Filaria:
+                        {
+                            // 犬フィラリア
+                            object kind = our.Rows[0][(string)kk.aisz()];
+                            if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aitr(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aits(), false)))
+                            // 錠剤、バトラー
+                            {
+                                heading = (string)kk.aivj();
+                            }
+                            else
+                            {
+                                heading = (string)kk.aivk();
+                            }
+                            break;
+                        }
+                    case DmType.Vaccine:
+                        {
+                            // ワクチン
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
+                            {
+                                heading = (string)kk.aivj();
+                            }
+                            else
+                            {
+                                heading = (string)kk.aivk();
+                            }
+                            break;
+                        }
+                    case DmType.Nomi:
+                        {
+                            // ノミ
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
+                            {
+                                heading = (string)kk.aivj();
+                            }
+                            else
+                            {
+                                heading = (string)kk.aivk();
+                            }
+                            break;
+                        }
+                    case DmType.Kyoken:
+                    case DmType.KyokenIssueList:
+                        {
+                            //狂犬
+                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
+                            {
+                                heading = (string)kk.aivl();
+                            }
+                            else
+                            {
+                                heading = (string)kk.aivj();
+                            }
+                            break;
+                        }
+                    case DmType.PetKind:
+                        {
+                            //混合
+                            string[] kinds = ag.c();
+                            object kind = our.Rows[0][(string)kk.aisz()];
+                            if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
+                            {
+                                heading = (string)kk.aivm();
+                            }
+                            else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[0], false))
+                            {
+                                heading = (kk.aivn() + ag.c()[0] + kk.aivo());
+                            }
+                            else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[1], false))
+                            {
+                                heading = (kk.aivn() + ag.c()[1] + kk.aivo());
+                            }
+                            break;
+                        }
+                    case DmType.User1:
+                        {
+                            break;
+                        }
+                    case DmType.User2:
+                        {
+                            break;
+                        }
+                    case DmType.User3:
+                        {
+                            break;
+                        }
+                    case DmType.User4:
+                        {
+                            break;
+                        }
+                    case DmType.User5:
+                        {
+                            break;
+                        }
+                }
+                
+                report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivp()].Text = heading;
+            }
+        }
+        private string GetReportTitle()
+        {
+            string title = "";
+            //--> 戻り値
+            switch (otq)
+            {
+                case DmType.Normal:
+                    {
+                        title = (string)kk.aivd();
+                        break;
+                    }
+                case DmType.Filaria:
+                    {
+                        title = (string)kk.aiuy();
+                        break;
+                    }
+                case DmType.Vaccine:
+                    {
+                        title = (string)kk.aiuz();
+                        break;
+                    }
+                case DmType.Nomi:
+                    {
+                        title = (string)kk.aiva();
+                        break;
+                    }
+                case DmType.Kyoken:
+                case DmType.KyokenIssueList:
+                    {
+                        title = (string)kk.aivb();
+                        break;
+                    }
+                case DmType.PetKind:
+                    {
+                        title = (string)kk.aivc();
+                        break;
+                    }
+                case DmType.Unpaid:
+                    {
+                        title = (string)kk.aelo();
+                        break;
+                    }
+                case DmType.User1:
+                case DmType.User2:
+                case DmType.User3:
+                case DmType.User4:
+                case DmType.User5:
+                    {
+                        title = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(Microsoft.VisualBasic.CompilerServices.Operators.ConcatenateObject(((our.Rows.Count > 0) ? our.Rows[0][(string)kk.aive()] : kk.airf()), kk.aivf()));
+                        break;
+                    }
+                case DmType.ListCustNo:
+                    {
+                        title = (string)kk.aivg();
+                        break;
+                    }
+                case DmType.ListKana:
+                    {
+                        title = (string)kk.aivh();
+                        break;
+                    }
+            }
+            return title;
+        }
+        private void WriteDmText(string text, System.Data.DataTable table)
+        {
+            switch (otq)
+            {
+                case DmType.Normal:
+                    {
+                        g(text, table);
+                        break;
+                    }
+                case DmType.Filaria:
+                    {
+                        xbn(text, table);
+                        break;
+                    }
+                case DmType.Vaccine:
+                    {
+                        w(text, table);
+                        break;
+                    }
+                case DmType.Nomi:
+                    {
+                        ovc(text, table);
+                        break;
+                    }
+                case DmType.Kyoken:
+                case DmType.KyokenIssueList:
+                    {
+                        x(text, table);
+                        break;
+                    }
+                case DmType.PetKind:
+                    {
+                        c(text, table);
+                        break;
+                    }
+                case DmType.Unpaid:
+                    {
+                        F(text, table);
+                        break;
+                    }
+                case DmType.User1:
+                case DmType.User2:
+                case DmType.User3:
+                case DmType.User4:
+                case DmType.User5:
+                    {
+                        __n7902699be42c8a8e46fbbb45(text, table);
+                        break;
+                    }
+                case DmType.ListCustNo:
+                    {
+                        b(text, table);
+                        break;
+                    }
+                case DmType.ListKana:
+                    {
+                        Q(text, table);
+                        break;
+                    }
+                case DmType.FileImport:
+                    {
+                        g(text, table);
+                        break;
+                    }
+                // GetDmText_NormalTypeと同じ
+                case DmType.PickUp:
+                    {
+                        // 品切れ商品リスト
+                        W(text, table);
+                        break;
+                    }
+            }
+        }
+        private string GetWeightClassName(int weightClass)
+        {
+            // 体重区分
+            string name = "";
+            switch (weightClass)
+            {
+                case 0:
+                    {
+                        name = (string)kk.ykm();
+                        break;
+                    }
+                case 1:
+                    {
+                        name = (string)kk.ykn();
+                        break;
+                    }
+                case 2:
+                    {
+                        name = (string)kk.yko();
+                        break;
+                    }
+                case 3:
+                    {
+                        name = (string)kk.ykp();
+                        break;
+                    }
+                case 4:
+                    {
+                        name = (string)kk.ykq();
+                        break;
+                    }
+                default:
+                    {
+                        name = (string)kk.ablp();
+                        break;
+                    }
+            }
+
+            //--> 戻り値
+            string result = name;
+            return result;
+        }
+        private string GetSpecialSpeedText(int speed)
+        {
+            // 特別な感染力
+            string text = "";
+            switch (speed)
+            {
+                case 0:
+                    {
+                        text = "";
+                        break;
+                    }
+                // 大,中,小
+                case 1:
+                    {
+                        text = (string)kk.aauz();
+                        break;
+                    }
+                case 2:
+                    {
+                        text = (string)kk.abln();
+                        break;
+                    }
+                case 3:
+                    {
+                        text = (string)kk.ablo();
+                        break;
+                    }
+            }
+
+            //--> 戻り値
+            string result = text;
+            return result;
+        }
+        private void WriteDmDetail(string text, System.Data.DataTable table)
+        {
+            switch (otq)
+            {
+                case DmType.Normal:
+                    {
+                        r(text, table);
+                        break;
+                    }
+                case DmType.Filaria:
+                    {
+                        e(text, table);
+                        break;
+                    }
+                case DmType.Vaccine:
+                    {
+                        __n2c624232cdd221771294dfbb(text, table);
+                        break;
+                    }
+                case DmType.Nomi:
+                    {
+                        v(text, table);
+                        break;
+                    }
+                case DmType.Kyoken:
+                case DmType.KyokenIssueList:
+                    {
+                        G(text, table);
+                        break;
+                    }
+                case DmType.PetKind:
+                    {
+                        H(text, table);
+                        break;
+                    }
+                case DmType.Unpaid:
+                    {
+                        z(text, table);
+                        break;
+                    }
+                case DmType.User1:
+                case DmType.User2:
+                case DmType.User3:
+                case DmType.User4:
+                case DmType.User5:
+                    {
+                        q(text, table);
+                        break;
+                    }
+                case DmType.ListCustNo:
+                    {
+                        K(text, table);
+                        break;
+                    }
+                case DmType.ListKana:
+                    {
+                        s(text, table);
+                        break;
+                    }
+                case DmType.FileImport:
+                    {
+                        r(text, table);
+                        break;
+                    }
+                case DmType.PickUp:
+                    {
+                        // 品切れ商品リスト
+                        d(text, table);
+                        break;
+                    }
+            }
+        }
+    }
+}

@@ -1,0 +1,726 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Runtime.CompilerServices;
+using System.Text;
+using System.Windows.Forms;
+using g;
+using w;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	public partial class MDIParentStart : Form
+	{
+		/// <summary>
+		/// Doubles single quotes so a value can sit inside a quoted SQL or DataTable filter
+		/// literal. Null passes through as null.
+		/// </summary>
+		private static string EscapeQuotes(string value)
+		{
+			return value == null ? null : value.Replace("'", "''");
+		}
+
+		/// <summary>
+		/// Gives every distinct value of two columns a short code and builds per-row codes from
+		/// them. Codes depend on the row order from the sort below, so changing that sort renumbers
+		/// everything.
+		/// </summary>
+		private void UpdateCodeAssignments(SqlCommand command)
+		{
+			DataTable dataTable = new DataTable();
+			try
+			{
+				command.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(kk.ypv(), ac.wK), kk.yqa()));
+				dataTable.Load(command.ExecuteReader());
+				Dictionary<string, string> owner = new Dictionary<string, string>();
+				Dictionary<string, string> dictionary = new Dictionary<string, string>();
+				// This sort fixes which value gets code 0, 1, 2 and so on. Each key gets its code
+				// only at its first sighting.
+				DataRow[] array = dataTable.Select(null, kk.abqp());
+				for (int index = 0; index < array.Length; index = checked(index + 1))
+				{
+					DataRow row = array[index];
+					string Index = Conversions.ToString(row[kk.ysl()]);
+					// Repeated keys keep the code from their first row, so each distinct key gets
+					// exactly one code.
+					if (owner.ContainsKey(Index) == false)
+					{
+						int count = owner.Count;
+						string str2;
+						// The first 100 keys (counts 0 to 99) use the kk.abgd() number format.
+						// After that, each code is a letter plus one base-36 character.
+						if (owner.Count <= 99)
+						{
+							str2 = count.ToString(kk.abgd());
+						}
+						else
+						{
+							// The letter steps once per 36 keys: count 100 gives 'A', 136 gives
+							// 'B', 172 gives 'C'. Past count 1035 the letter goes beyond 'Z'.
+							int num1 = checked(count - 100) / 36;
+							string str4 = Conversions.ToString(Strings.ChrW(checked(num1 + 65)));
+							int num2 = checked(count - 100) % 36;
+							string str6;
+							// Remainders 0 to 9 become a digit and 10 to 35 become 'A' to 'Z'. So
+							// count 109 gives "A9", 110 gives "AA" and 135 gives "AZ".
+							if (num2 <= 9)
+							{
+								str6 = Conversions.ToString(num2);
+							}
+							else
+							{
+								str6 = Conversions.ToString(Strings.ChrW(checked(num2 - 10 + 65)));
+							}
+							str2 = Conversions.ToString(Operators.AddObject(str4, str6));
+						}
+						owner.Add(Index, str2);
+					}
+					string str7 = Conversions.ToString(row[kk.yqm()]);
+					// This second key set is numbered independently from zero with the same
+					// scheme, so both sets can reuse the same codes.
+					if (dictionary.ContainsKey(str7) == false)
+					{
+						int count = dictionary.Count;
+						string str2;
+						if (dictionary.Count <= 99)
+						{
+							str2 = count.ToString(kk.abgd());
+						}
+						else
+						{
+							int num3 = checked(count - 100) / 36;
+							string str9 = Conversions.ToString(Strings.ChrW(checked(num3 + 65)));
+							int num4 = checked(count - 100) % 36;
+							string str11;
+							if (num4 <= 9)
+							{
+								str11 = Conversions.ToString(num4);
+							}
+							else
+							{
+								str11 = Conversions.ToString(Strings.ChrW(checked(num4 - 10 + 65)));
+							}
+							str2 = Conversions.ToString(Operators.AddObject(str9, str11));
+						}
+						dictionary.Add(str7, str2);
+					}
+				}
+				// Visits every pairing of the two key sets, including pairings that have no rows.
+				// The update below still runs for those pairings.
+				foreach (KeyValuePair<string, string> item in owner)
+				{
+					string key1 = item.Key;
+					string str1 = item.Value;
+					foreach (KeyValuePair<string, string> keyValuePair in dictionary)
+					{
+						string key2 = keyValuePair.Key;
+						string str2 = keyValuePair.Value;
+						// The keys are escaped before going into the filter because a quote in a
+						// key would end the literal early.
+						DataRow[] drArray = dataTable.Select(Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.yql(), EscapeQuotes(key1)), kk.abqq()), EscapeQuotes(key2)), kk.ydw())));
+						int index1 = 0;
+						int num1 = checked(drArray.Length - 1);
+						int index2 = index1;
+						while (index2 <= num1)
+						{
+							DataRow dataRow = drArray[index2];
+							int num2 = Conversions.ToInteger(dataRow[kk.ypr()]);
+							// The row code is the first code, then the second code, then the row's
+							// 1-based position within its pair. For example, the third matching
+							// row of "05" and "12" gets "0512" plus 3 in the kk.abjm() format.
+							string str3 = Conversions.ToString(Operators.AddObject(Operators.AddObject(str1, str2), checked(index2 + 1).ToString(kk.abjm())));
+							command.CommandText = Conversions.ToString(Operators.AddObject(kk.yyj(), ac.wK));
+							SqlCommand sqlCommand1 = command;
+							// str3 is built only from generated codes and the format string, so it
+							// is not escaped.
+							sqlCommand1.CommandText = Conversions.ToString(Operators.AddObject(sqlCommand1.CommandText, Operators.AddObject(Operators.AddObject(kk.abqj(), str3), kk.ydw())));
+							SqlCommand sqlCommand2 = command;
+							sqlCommand2.CommandText = Conversions.ToString(Operators.AddObject(sqlCommand2.CommandText, Operators.AddObject(Operators.AddObject(kk.abqr(), Conversions.ToString(num2)), kk.yqa())));
+							// Each matching row is updated by its own key column, which is the
+							// integer read just above.
+							command.ExecuteNonQuery();
+							command.CommandText = Conversions.ToString(Operators.AddObject(kk.yyj(), ac.wA));
+							SqlCommand sqlCommand3 = command;
+							// The same second-key update is repeated for every row of the pair.
+							// Only the last run of it matters.
+							sqlCommand3.CommandText = Conversions.ToString(Operators.AddObject(sqlCommand3.CommandText, Operators.AddObject(Operators.AddObject(kk.abqs(), EscapeQuotes(key2)), kk.ydw())));
+							SqlCommand sqlCommand4 = command;
+							sqlCommand4.CommandText = Conversions.ToString(Operators.AddObject(sqlCommand4.CommandText, Operators.AddObject(kk.abqt(), Operators.AddObject(str2, kk.aapp()))));
+							command.ExecuteNonQuery();
+							checked { ++index2; }
+						}
+						// This runs once per pairing, so the first-key update repeats for each
+						// second key.
+						command.CommandText = Conversions.ToString(Operators.AddObject(kk.yyj(), ac.wX));
+						SqlCommand sqlCommand5 = command;
+						sqlCommand5.CommandText = Conversions.ToString(Operators.AddObject(sqlCommand5.CommandText, Operators.AddObject(Operators.AddObject(kk.abqu(), EscapeQuotes(key1)), kk.ydw())));
+						SqlCommand sqlCommand6 = command;
+						sqlCommand6.CommandText = Conversions.ToString(Operators.AddObject(sqlCommand6.CommandText, Operators.AddObject(Operators.AddObject(kk.abqv(), str1), kk.aapp())));
+						command.ExecuteNonQuery();
+					}
+				}
+			}
+			catch (Exception ex)
+			{
+				// Records the error for the Visual Basic runtime and then passes it to the caller.
+				// Any partial updates already made are not undone here.
+				ProjectData.SetProjectError(ex);
+				Exception exception = ex;
+				throw exception;
+			}
+			finally
+			{
+				// The table is released whether the updates finish or fail.
+				dataTable.Dispose();
+			}
+		}
+
+		/// <summary>
+		/// The source rows are read before the abqo statement runs on ac.d, so that statement
+		/// cannot change what gets copied. The same rows are then written to ac.o and then to ac.i.
+		/// </summary>
+		private void CopyCodeTable(SqlCommand command)
+		{
+			DataTable dataTable = new DataTable();
+			try
+			{
+				command.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(kk.abqn(), ac.wK), kk.yqa()));
+				dataTable.Load(command.ExecuteReader());
+				command.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(kk.abqo(), ac.d), kk.yqa()));
+				command.ExecuteNonQuery();
+				CopyCodesWithProgress(command, dataTable);
+				CopyCodes(command, dataTable);
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception exception = ex;
+				throw exception;
+			}
+			finally
+			{
+				dataTable.Dispose();
+			}
+		}
+
+		/// <summary>
+		/// Writes each row's abqc value into ac.o by key and shows progress on the splash screen.
+		/// </summary>
+		private void CopyCodesWithProgress(SqlCommand command, DataTable table)
+		{
+			try
+			{
+				string Value = Conversions.ToString(kk.abqc());
+				SqlCommand sqlCommand1 = command;
+				sqlCommand1.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.abqd(), ac.o), kk.abqe()), Value), kk.abqf()));
+				// A DBNull result from the probe query means the abqg statement must run first.
+				// Only then do the row updates below have their target.
+				if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(command.ExecuteScalar())))
+				{
+					SqlCommand sqlCommand2 = command;
+					sqlCommand2.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.abqg(), ac.o), kk.abqh()), Value), kk.abqi()));
+					command.ExecuteNonQuery();
+				}
+				// Saves the splash text so it can be put back once the loop ends. If a row fails,
+				// the text is not restored.
+				string ActivateForm = rju.w.Text;
+				int index = 0;
+				int num = checked(table.Rows.Count - 1);
+				int index1 = index;
+				while (index1 <= num)
+				{
+					SplashScreen1 splash = rju;
+					string[] ExtraData = new string[5];
+					ExtraData[0] = kk.abqm();
+					// Progress counts from 1, so the last row shows "count of count". An empty
+					// table shows nothing and leaves the text unchanged.
+					int index2 = checked(index1 + 1);
+					ExtraData[1] = Conversions.ToString(index2);
+					ExtraData[2] = kk.xpw();
+					int count = table.Rows.Count;
+					ExtraData[3] = Conversions.ToString(count);
+					ExtraData[4] = kk.ycw();
+					splash.ruk(string.Concat(ExtraData));
+					DataRow row = table.Rows[index1];
+					// The key is written as a bare number and only the text value is escaped. A
+					// key that does not convert to an integer throws here.
+					int num1 = Conversions.ToInteger(row[kk.ypr()]);
+					string str = Conversions.ToString(row[kk.abqc()]);
+					SqlCommand sqlCommand3 = command;
+					sqlCommand3.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.yyj(), ac.o), kk.abqj()), EscapeQuotes(str)), kk.abqk()), Conversions.ToString(num1)), kk.abql()));
+					command.ExecuteNonQuery();
+					checked { ++index1; }
+				}
+				rju.ruk(ActivateForm);
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception exception = ex;
+				throw exception;
+			}
+		}
+
+		/// <summary>
+		/// Does the same copy as CopyCodesWithProgress, but into ac.i and without splash updates.
+		/// </summary>
+		private void CopyCodes(SqlCommand command, DataTable table)
+		{
+			try
+			{
+				string Value = Conversions.ToString(kk.abqc());
+				SqlCommand sqlCommand1 = command;
+				sqlCommand1.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.abqd(), ac.i), kk.abqe()), Value), kk.abqf()));
+				if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(command.ExecuteScalar())))
+				{
+					SqlCommand sqlCommand2 = command;
+					sqlCommand2.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.abqg(), ac.i), kk.abqh()), Value), kk.abqi()));
+					command.ExecuteNonQuery();
+				}
+				foreach (DataRow row in table.Rows)
+				{
+					int num1 = Conversions.ToInteger(row[kk.ypr()]);
+					string str = Conversions.ToString(row[kk.abqc()]);
+					SqlCommand sqlCommand3 = command;
+					sqlCommand3.CommandText = Conversions.ToString(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject(kk.yyj(), ac.i), kk.abqj()), EscapeQuotes(str)), kk.abqk()), Conversions.ToString(num1)), kk.abql()));
+					command.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception exception = ex;
+				throw exception;
+			}
+		}
+
+		private void RunDailyTask()
+		{
+			// The task runs only when ag.xjk() is true. A log line and a log entry are written
+			// before the work starts.
+			if (ag.xjk())
+			{
+				e.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
+				rju.AddLog(kk.abpz());
+				// ag.I() runs before the guarded call, so it is not covered by the message box
+				// below.
+				ag.I();
+				try
+				{
+					// A failure here is shown to the user and cleared instead of being thrown.
+					// Startup goes on after this.
+					e.xhl();
+				}
+				catch (Exception ex)
+				{
+					ProjectData.SetProjectError(ex);
+					Exception exception = ex;
+					string Message = Conversions.ToString(Operators.AddObject(kk.abqa(), exception.Message));
+					// The error text is added to a fixed prefix and shown with a warning icon.
+					MessageBox.Show(Message, kk.abqb(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					ProjectData.ClearProjectError();
+				}
+			}
+		}
+
+		internal class FormHelpers
+		{
+			internal static FormHome GetHome(MDIParentStart form)
+			{
+				return form.riu;
+			}
+
+			/// <summary>
+			/// Each setter detaches its handlers from the old form before attaching them to the new
+			/// one. This way a replaced form never calls back into this window. New delegate
+			/// objects still detach the old ones because delegates compare equal when they have the
+			/// same target and method.
+			/// </summary>
+			internal static void SetHome(MDIParentStart form, FormHome value)
+			{
+				FormHome.FormHidingEventHandler hidingHandler = new FormHome.FormHidingEventHandler(form.rlt);
+				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.B);
+				if (form.riu != null)
+				{
+					form.riu.FormHiding -= hidingHandler;
+					form.riu.FormClosing -= closingHandler;
+				}
+				form.riu = value;
+				if (form.riu != null)
+				{
+					form.riu.FormHiding += hidingHandler;
+					form.riu.FormClosing += closingHandler;
+				}
+			}
+
+			internal static FormCustInfo GetCustInfo(MDIParentStart form)
+			{
+				return form.riv;
+			}
+
+			internal static void SetCustInfo(MDIParentStart form, FormCustInfo value)
+			{
+				FormCustInfo.FormHidingEventHandler hidingHandler = new FormCustInfo.FormHidingEventHandler(form.rlw);
+				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.rlv);
+				if (form.riv != null)
+				{
+					form.riv.FormHiding -= hidingHandler;
+					form.riv.FormClosing -= closingHandler;
+				}
+				form.riv = value;
+				if (form.riv != null)
+				{
+					form.riv.FormHiding += hidingHandler;
+					form.riv.FormClosing += closingHandler;
+				}
+			}
+
+			internal static FormSearch GetSearch(MDIParentStart form)
+			{
+				return form.riw;
+			}
+
+			internal static void SetSearch(MDIParentStart form, FormSearch value)
+			{
+				FormSearch.FormHidingEventHandler hidingHandler = new FormSearch.FormHidingEventHandler(form.rlu);
+				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.U);
+				if (form.riw != null)
+				{
+					form.riw.FormHiding -= hidingHandler;
+					form.riw.FormClosing -= closingHandler;
+				}
+				form.riw = value;
+				if (form.riw != null)
+				{
+					form.riw.FormHiding += hidingHandler;
+					form.riw.FormClosing += closingHandler;
+				}
+			}
+
+			internal static FormAccount GetAccount(MDIParentStart form)
+			{
+				return form.riy;
+			}
+
+			/// <summary>
+			/// Only the hiding event is wired for this form and the setters below it. These forms
+			/// get no closing handler.
+			/// </summary>
+			internal static void SetAccount(MDIParentStart form, FormAccount value)
+			{
+				FormAccount.FormHidingEventHandler hidingHandler = new FormAccount.FormHidingEventHandler(form.rly);
+				if (form.riy != null)
+				{
+					form.riy.FormHiding -= hidingHandler;
+				}
+				form.riy = value;
+				if (form.riy != null)
+				{
+					form.riy.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormConsultHistory GetConsultHistory(MDIParentStart form)
+			{
+				return form.riz;
+			}
+
+			internal static void SetConsultHistory(MDIParentStart form, FormConsultHistory value)
+			{
+				FormConsultHistory.FormHidingEventHandler hidingHandler = new FormConsultHistory.FormHidingEventHandler(form.rlx);
+				if (form.riz != null)
+				{
+					form.riz.FormHiding -= hidingHandler;
+				}
+				form.riz = value;
+				if (form.riz != null)
+				{
+					form.riz.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormReserve GetReserve(MDIParentStart form)
+			{
+				return form.rja;
+			}
+
+			internal static void SetReserve(MDIParentStart form, FormReserve value)
+			{
+				FormReserve.FormHidingEventHandler hidingHandler = new FormReserve.FormHidingEventHandler(form.rma);
+				if (form.rja != null)
+				{
+					form.rja.FormHiding -= hidingHandler;
+				}
+				form.rja = value;
+				if (form.rja != null)
+				{
+					form.rja.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormSales GetSales(MDIParentStart form)
+			{
+				return form.rjb;
+			}
+
+			internal static void SetSales(MDIParentStart form, FormSales value)
+			{
+				FormSales.FormHidingEventHandler hidingHandler = new FormSales.FormHidingEventHandler(form.rmb);
+				if (form.rjb != null)
+				{
+					form.rjb.FormHiding -= hidingHandler;
+				}
+				form.rjb = value;
+				if (form.rjb != null)
+				{
+					form.rjb.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormSpreadsheet GetSpreadsheet(MDIParentStart form)
+			{
+				return form.rjc;
+			}
+
+			internal static void SetSpreadsheet(MDIParentStart form, FormSpreadsheet value)
+			{
+				FormSpreadsheet.FormHidingEventHandler hidingHandler = new FormSpreadsheet.FormHidingEventHandler(form.rmc);
+				if (form.rjc != null)
+				{
+					form.rjc.FormHiding -= hidingHandler;
+				}
+				form.rjc = value;
+				if (form.rjc != null)
+				{
+					form.rjc.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormInsRezept GetInsRezept(MDIParentStart form)
+			{
+				return form.rjd;
+			}
+
+			internal static void SetInsRezept(MDIParentStart form, FormInsRezept value)
+			{
+				FormInsRezept.FormHidingEventHandler hidingHandler = new FormInsRezept.FormHidingEventHandler(form.rmd);
+				if (form.rjd != null)
+				{
+					form.rjd.FormHiding -= hidingHandler;
+				}
+				form.rjd = value;
+				if (form.rjd != null)
+				{
+					form.rjd.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormDM GetDM(MDIParentStart form)
+			{
+				return form.rje;
+			}
+
+			internal static void SetDM(MDIParentStart form, FormDM value)
+			{
+				FormDM.FormHidingEventHandler hidingHandler = new FormDM.FormHidingEventHandler(form.rmi);
+				if (form.rje != null)
+				{
+					form.rje.FormHiding -= hidingHandler;
+				}
+				form.rje = value;
+				if (form.rje != null)
+				{
+					form.rje.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormSpecList GetSpecList(MDIParentStart form)
+			{
+				return form.rjf;
+			}
+
+			internal static void SetSpecList(MDIParentStart form, FormSpecList value)
+			{
+				FormSpecList.FormHidingEventHandler hidingHandler = new FormSpecList.FormHidingEventHandler(form.rlz);
+				if (form.rjf != null)
+				{
+					form.rjf.FormHiding -= hidingHandler;
+				}
+				form.rjf = value;
+				if (form.rjf != null)
+				{
+					form.rjf.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormBizVisitCount GetBizVisitCount(MDIParentStart form)
+			{
+				return form.rjg;
+			}
+
+			internal static void SetBizVisitCount(MDIParentStart form, FormBizVisitCount value)
+			{
+				FormBizVisitCount.FormHidingEventHandler hidingHandler = new FormBizVisitCount.FormHidingEventHandler(form.rme);
+				if (form.rjg != null)
+				{
+					form.rjg.FormHiding -= hidingHandler;
+				}
+				form.rjg = value;
+				if (form.rjg != null)
+				{
+					form.rjg.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormBizCustDataByRyokinNo GetBizCustDataByRyokinNo(MDIParentStart form)
+			{
+				return form.rjh;
+			}
+
+			internal static void SetBizCustDataByRyokinNo(MDIParentStart form, FormBizCustDataByRyokinNo value)
+			{
+				FormBizCustDataByRyokinNo.FormHidingEventHandler hidingHandler = new FormBizCustDataByRyokinNo.FormHidingEventHandler(form.rmf);
+				if (form.rjh != null)
+				{
+					form.rjh.FormHiding -= hidingHandler;
+				}
+				form.rjh = value;
+				if (form.rjh != null)
+				{
+					form.rjh.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static FormBizByMonth GetBizByMonth(MDIParentStart form)
+			{
+				return form.rji;
+			}
+
+			internal static void SetBizByMonth(MDIParentStart form, FormBizByMonth value)
+			{
+				FormBizByMonth.FormHidingEventHandler hidingHandler = new FormBizByMonth.FormHidingEventHandler(form.rmg);
+				if (form.rji != null)
+				{
+					form.rji.FormHiding -= hidingHandler;
+				}
+				form.rji = value;
+				if (form.rji != null)
+				{
+					form.rji.FormHiding += hidingHandler;
+				}
+			}
+
+			internal static bool GetOptionFlag(MDIParentStart form)
+			{
+				return form.riq;
+			}
+
+			internal static string GetOptionText(MDIParentStart form)
+			{
+				return form.rir;
+			}
+
+			internal static bool IsNotLocked(MDIParentStart form)
+			{
+				return !form.rjj;
+			}
+
+			internal static string GetStatusText(MDIParentStart form)
+			{
+				return form.rjp;
+			}
+
+			internal static float GetScale()
+			{
+				return MDIParentStart.ril;
+			}
+
+			/// <summary>
+			/// Clears the buffered calling data for the configured terminal type. Bytes are written
+			/// to the serial port only while it is open.
+			/// </summary>
+			internal static void ReleaseDevices(MDIParentStart form)
+			{
+				if (form.rjy != null && form.rjy.IsOpen)
+				{
+					string terminal = ag.S();
+					if (Operators.CompareString(terminal, ac.ALOHA, false) == 0)
+					{
+						form.rkr.Clear();
+						form.rks = "";
+						form.rkv.Clear();
+						form.rkw = "";
+					}
+					else if (Operators.CompareString(terminal, ac.TA_NTT, false) == 0 || Operators.CompareString(terminal, ac.TA_ATERM, false) == 0)
+					{
+						form.rkz.Clear();
+						form.rla = "";
+						// Each reset string comes from a date format pattern and is encoded with
+						// the kk.adnr() encoding. Literal parts of the pattern are written as they
+						// are.
+						byte[] firstBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.advz()));
+						form.rjy.Write(firstBytes, 0, firstBytes.Length);
+						byte[] secondBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwa()));
+						form.rjy.Write(secondBytes, 0, secondBytes.Length);
+						// A third string is sent only when ag.rtd() returns 3.
+						if (ag.rtd() == 3)
+						{
+							byte[] thirdBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwb()));
+							form.rjy.Write(thirdBytes, 0, thirdBytes.Length);
+						}
+					}
+					else if (Operators.CompareString(terminal, ac.TA_ALEXON, false) == 0)
+					{
+						form.rlb.Clear();
+						form.rlc = "";
+						byte[] resetBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwc()));
+						form.rjy.Write(resetBytes, 0, resetBytes.Length);
+					}
+				}
+				// xdo() runs whether or not the port was open.
+				form.xdo();
+				if (form.rlh != null)
+				{
+					try
+					{
+						// Close errors are swallowed so shutdown can go on. If Close throws, rlh
+						// stays set.
+						form.rlh.Close();
+						form.rlh = null;
+					}
+					catch (Exception ex)
+					{
+						ProjectData.SetProjectError(ex);
+						ProjectData.ClearProjectError();
+					}
+				}
+			}
+
+			/// <summary>
+			/// Keeps a single history dialog open at a time. A second request brings the existing
+			/// dialog to the front instead of opening another.
+			/// </summary>
+			internal static void ShowCallingHistory(MDIParentStart form, object sender, EventArgs args)
+			{
+				// The terminal type is checked when the dialog is created. Changing it later does
+				// not change an open dialog.
+				bool isAloha = Operators.CompareString(ag.S(), ac.ALOHA, false) == 0;
+				if (form.rlk == null)
+				{
+					form.rlk = new DialogCallingHistory(form, form.rld, isAloha);
+					form.rlk.FormClosed += new FormClosedEventHandler(form.rmr);
+					form.rlk.Show();
+				}
+				else
+				{
+					form.rlk.Activate();
+				}
+			}
+		}
+
+		public delegate void Delegate_DispCalling(string calling_data);
+	}
+}

@@ -1,0 +1,4 @@
+Partial Class DialogKensaItemAddEdit
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,65 @@
+Partial Class FormClinicData
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents btn_ok As System.Windows.Forms.Button
+    Friend WithEvents btn_cancel As System.Windows.Forms.Button
+    Friend WithEvents tbx_clinic_name As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_director As System.Windows.Forms.TextBox
+    Friend WithEvents tbx_clinic_postcode As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_addr As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_tel As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_fax As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents tbx_bank_account_name As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents tbx_bank_account_no As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents tbx_bank_name As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_contact_info As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents pnl_logo As System.Windows.Forms.Panel
+    Friend WithEvents pbx_userlogo As System.Windows.Forms.PictureBox
+    Friend WithEvents rbtn_logo_img As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn_logo_text As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_logo_text As System.Windows.Forms.Label
+    Friend WithEvents pnl_logo_img_settings As System.Windows.Forms.Panel
+    Friend WithEvents btn_logo_regist As System.Windows.Forms.Button
+    Friend WithEvents pnl_logo_text_settings As System.Windows.Forms.Panel
+    Friend WithEvents tbx_logo_text_subtitle As System.Windows.Forms.TextBox
+    Friend WithEvents updown_logo_text_size As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbx_logo_text_bold As System.Windows.Forms.CheckBox
+    Friend WithEvents cbx_logo_text_subtitle As System.Windows.Forms.CheckBox
+    Friend WithEvents cbbx_logo_text_type As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lbl_logo_subtitle As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_logo_text_size As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents pbx_logo As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnl_logo_l As System.Windows.Forms.Panel
+    Friend WithEvents pbx_logo_L As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_logo_L_subtitle As System.Windows.Forms.Label
+    Friend WithEvents lbl_logo_L_text As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_job_title As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents tbx_clinic_nickname As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbtn_img_user As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn_img_default As System.Windows.Forms.RadioButton
+    Friend WithEvents pbx_home_img_default As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_img_regist As System.Windows.Forms.Button
+    Friend WithEvents pbx_home_img_user As System.Windows.Forms.PictureBox
+End Class

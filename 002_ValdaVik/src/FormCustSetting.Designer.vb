@@ -1,0 +1,109 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormCustSetting
+    Inherits System.Windows.Forms.Form
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btn_custtype_nextreason = New System.Windows.Forms.Button()
+        Me.pnl_btns = New System.Windows.Forms.Panel()
+        Me.btn_close = New System.Windows.Forms.Button()
+        Me.btn_dm_userdef = New System.Windows.Forms.Button()
+        Me.btn_dummy = New System.Windows.Forms.Button()
+        Me.pnl_btns.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'btn_custtype_nextreason
+        '
+        Me.btn_custtype_nextreason.Location = New System.Drawing.Point(35, 69)
+        Me.btn_custtype_nextreason.Name = "btn_custtype_nextreason"
+        Me.btn_custtype_nextreason.Size = New System.Drawing.Size(143, 35)
+        Me.btn_custtype_nextreason.TabIndex = 1
+        Me.btn_custtype_nextreason.Text = "顧客タイプ・次回アクション"
+        Me.btn_custtype_nextreason.UseVisualStyleBackColor = True
+        '
+        'pnl_btns
+        '
+        Me.pnl_btns.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.pnl_btns.BackColor = System.Drawing.SystemColors.Control
+        Me.pnl_btns.Controls.Add(Me.btn_close)
+        Me.pnl_btns.Location = New System.Drawing.Point(0, 128)
+        Me.pnl_btns.Name = "pnl_btns"
+        Me.pnl_btns.Size = New System.Drawing.Size(214, 50)
+        Me.pnl_btns.TabIndex = 2
+        '
+        'btn_close
+        '
+        Me.btn_close.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn_close.Font = New System.Drawing.Font("Meiryo UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btn_close.Location = New System.Drawing.Point(113, 11)
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(90, 28)
+        Me.btn_close.TabIndex = 0
+        Me.btn_close.Text = "閉じる"
+        Me.btn_close.UseVisualStyleBackColor = True
+        '
+        'btn_dm_userdef
+        '
+        Me.btn_dm_userdef.Location = New System.Drawing.Point(35, 19)
+        Me.btn_dm_userdef.Name = "btn_dm_userdef"
+        Me.btn_dm_userdef.Size = New System.Drawing.Size(143, 35)
+        Me.btn_dm_userdef.TabIndex = 0
+        Me.btn_dm_userdef.Text = "DM（ユーザー定義）"
+        Me.btn_dm_userdef.UseVisualStyleBackColor = True
+        '
+        'btn_dummy
+        '
+        Me.btn_dummy.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btn_dummy.Location = New System.Drawing.Point(0, 0)
+        Me.btn_dummy.Name = "btn_dummy"
+        Me.btn_dummy.Size = New System.Drawing.Size(1, 1)
+        Me.btn_dummy.TabIndex = 999
+        Me.btn_dummy.TabStop = False
+        Me.btn_dummy.UseVisualStyleBackColor = True
+        '
+        'FormCustSetting
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(214, 178)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.btn_dummy)
+        Me.Controls.Add(Me.pnl_btns)
+        Me.Controls.Add(Me.btn_dm_userdef)
+        Me.Controls.Add(Me.btn_custtype_nextreason)
+        Me.Font = New System.Drawing.Font("Meiryo UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "FormCustSetting"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "顧客"
+        Me.pnl_btns.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btn_custtype_nextreason As System.Windows.Forms.Button
+    Friend WithEvents pnl_btns As System.Windows.Forms.Panel
+    Friend WithEvents btn_close As System.Windows.Forms.Button
+    Friend WithEvents btn_dm_userdef As System.Windows.Forms.Button
+    Friend WithEvents btn_dummy As System.Windows.Forms.Button
+End Class

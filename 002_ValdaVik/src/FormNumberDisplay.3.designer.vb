@@ -1,0 +1,4 @@
+Partial Class FormNumberDisplay
+    Inherits System.Windows.Forms.Form
+
+End Class
