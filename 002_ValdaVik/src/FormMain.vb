@@ -707,7 +707,7 @@ Partial Public Class FormMain
         ' The six calls share cm and its open connection, and run in this order. Any exception
         ' propagates to TableMaintenance and skips the remaining calls.
         M(cm)
-        w(cm)
+        TableMainte_w(cm)
         D(cm)
         f(cm)
         r(cm)

@@ -917,9 +917,9 @@ ERR_EXIT:
         Friend Shared Sub WaitSeconds(ByRef sec As Single)
             ' Busy-waits on Timer, the seconds since midnight, without processing any window
             ' messages.
-            Dim now As Double = Timer
+            Dim now As Double = DateAndTime.Timer
             Do
-            Loop Until Timer > now + sec
+            Loop Until DateAndTime.Timer > now + sec
         End Sub
 
     End Class

@@ -384,6 +384,8 @@ Partial Class ClsConst
         Professional = 3
         Enterprise = 4
         Trial = 5
+        None = -1
+        Lite = Light
     End Enum
 
 End Class
