@@ -2,7 +2,6 @@ namespace EvviZo
 {
     using C1.Win.C1Sizer;
     using Microsoft.VisualBasic.CompilerServices;
-    using Newtone.ImageKit.Win.ImageKit;
     using System;
     using System.ComponentModel;
     using System.Data.SqlClient;
@@ -11,6 +10,7 @@ namespace EvviZo
     using System.IO;
     using System.Runtime.CompilerServices;
     using System.Windows.Forms;
+    using ACTable = global::w.ac;
 
     [DesignerGenerated]
     public partial class FormHome : Form

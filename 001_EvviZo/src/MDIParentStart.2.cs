@@ -5,6 +5,7 @@ using Microsoft.VisualBasic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
+using QueryPara = global::w.ac;
 
 namespace EvviZo
 {

@@ -238,7 +238,7 @@ namespace EvviZo
 							{
 								sTel = "";
 								sPrefix = "";
-								ra = w(sId, ref strArea);
+								ra = FindFriendByBarcode(sId, ref strArea);
 								if (ra == null || ra.Length == 0)
 								{
 									sCityCode = global::g.kk.adjd();

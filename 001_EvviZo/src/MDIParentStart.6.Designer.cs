@@ -7,6 +7,7 @@ using System.Data.SqlClient;
 using System.Runtime.CompilerServices;
 using System.Text;
 using System.Windows.Forms;
+using DBAccess = global::w.ac;
 
 namespace EvviZo
 {

@@ -11,6 +11,8 @@ using System.Text;
 using System.Windows.Forms;
 using C1.Win.C1Sizer;
 using Microsoft.VisualBasic.CompilerServices;
+using AppConst = global::w.ac;
+using SessionInfo = global::w.a;
 
 namespace EvviZo
 {

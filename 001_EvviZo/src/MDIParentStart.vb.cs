@@ -513,8 +513,8 @@ namespace EvviZo
         // 秒更新
         private void UpdateClock(object sender, EventArgs e)
         {
-            b.Text = DateAndTime.Now.ToString("MM.dd.yyyy HH:mm");
-            b.Update();
+            lbl_clock.Text = DateAndTime.Now.ToString("MM.dd.yyyy HH:mm");
+            lbl_clock.Update();
         }
         #endregion
 

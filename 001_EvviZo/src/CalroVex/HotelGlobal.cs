@@ -1,5 +1,4 @@
 using CalroVex;
-using Peaks.Common;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;

@@ -9,7 +9,7 @@ using Microsoft.VisualBasic;
 
 namespace w
 {
-    internal partial class ClinicSettings
+    internal static partial class ag
     {
         // クリニック情報を格納するテーブル
         private static DataTable dtClinicData;
@@ -121,7 +121,7 @@ namespace w
         /// created empty are filled only by an explicit Load call, so reading one before its Load
         /// sees zero rows rather than a null.
         /// </summary>
-        static ClinicSettings() {
+        static ag() {
             dtClinicData = null;
             dtVeterinarys = null;
             dtStaffs = null;

@@ -9,8 +9,6 @@ using System.Windows.Forms;
 using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using Peaks.Calendar7.Peaks7;
-using Peaks.Winux.Forms;
 using C1.Win.BarCode;
 using C1.Win.C1FlexGrid;
 using C1.Win.C1Input;

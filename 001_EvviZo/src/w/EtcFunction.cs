@@ -6,7 +6,6 @@ using System.Data.SqlClient;
 using System.IO;
 using C1.C1Excel;
 using System.Data;
-using EvviZo.My.MyProject.Resources;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System.Runtime.CompilerServices;
@@ -14,12 +13,12 @@ using System.Runtime.InteropServices;
 using g;
 using EvviZo;
 using w;
-using x;
 using System.Windows.Forms.Design;
 using System.Threading;
 using System.Drawing;
 using System.Drawing.Imaging;
 using EvviZo.My;
+using Impl = w.e.ә;
 
 namespace w
 {

@@ -1,4 +1,3 @@
-using Peaks.Common;
 using System;
 using System.Data.SqlClient;
 using System.Drawing;

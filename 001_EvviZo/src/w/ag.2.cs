@@ -7,6 +7,7 @@ using Microsoft.VisualBasic;
 using Microsoft.Win32;
 using System.IO;
 using System.Drawing;
+using Common = w.ac;
 
 namespace w
 {

@@ -89,8 +89,8 @@ namespace w
                         headerValue2 = "";
                     }
                     string headerValue3;
-                    if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(table.Rows[0][kk.zic()]))) {
-                        headerValue3 = Conversions.ToString(table.Rows[0][kk.zic()]);
+                    if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(table.Rows[0][(string)kk.zic()]))) {
+                        headerValue3 = Conversions.ToString(table.Rows[0][(string)kk.zic()]);
                     } else {
                         headerValue3 = "";
                     }
@@ -110,21 +110,21 @@ namespace w
                         output.Append(kk.zae() + detailKey);
                         int detailSeq = Conversions.ToInteger(row[kk.abaq()]);
                         output.Append(kk.zae() + Conversions.ToString(detailSeq));
-                        string detailCode = Conversions.ToString(row[kk.zid()]);
+                        string detailCode = Conversions.ToString(row[(string)kk.zid()]);
                         if (removeSecondChar) {
                             detailCode = detailCode.Substring(0, 1) + detailCode.Substring(2);
                         }
                         output.Append(kk.zae() + detailCode);
-                        string detailName = GetLeftBString(Conversions.ToString(row[kk.zif()]), 50);
+                        string detailName = GetLeftBString(Conversions.ToString(row[(string)kk.zif()]), 50);
                         output.Append(kk.zae() + detailName);
-                        int amount1 = Conversions.ToInteger(row[kk.zig()]);
+                        int amount1 = Conversions.ToInteger(row[(string)kk.zig()]);
                         output.Append(kk.zae() + Conversions.ToString(amount1));
-                        int amount2 = Conversions.ToInteger(row[kk.zie()]);
+                        int amount2 = Conversions.ToInteger(row[(string)kk.zie()]);
                         output.Append(kk.zae() + Conversions.ToString(amount2));
                         int flagValue1;
                         // Boolean columns are written as 1 or 0, not True or False. A DBNull here
                         // throws and fails the export.
-                        if (!Conversions.ToBoolean(row[kk.zij()])) {
+                        if (!Conversions.ToBoolean(row[(string)kk.zij()])) {
                             flagValue1 = 0;
                         } else {
                             flagValue1 = 1;
@@ -132,7 +132,7 @@ namespace w
                         int flag1 = flagValue1;
                         output.Append(kk.zae() + Conversions.ToString(flag1));
                         int flagValue2;
-                        if (!Conversions.ToBoolean(row[kk.zil()])) {
+                        if (!Conversions.ToBoolean(row[(string)kk.zil()])) {
                             flagValue2 = 0;
                         } else {
                             flagValue2 = 1;
@@ -180,7 +180,7 @@ namespace w
                     string filePath = outputDirectory + kk.abay() + slipNo + kk.aapn();
                     // false means overwrite: a second export of the same slip replaces the earlier
                     // file.
-                    StreamWriter writer = new StreamWriter(filePath, false, Encoding.GetEncoding(kk.zcx()));
+                    StreamWriter writer = new StreamWriter(filePath, false, Encoding.GetEncoding((string)kk.zcx()));
                     using (writer) {
                         writer.Write(output.ToString());
                         writer.Close();
@@ -315,7 +315,7 @@ namespace w
             // The temporary file name includes the current time and the key. This keeps concurrent
             // or repeated calls from reading each other's output.
             DateTime now = DateAndTime.Now;
-            parts[2] = now.ToString(kk.zfl());
+            parts[2] = now.ToString((string)kk.zfl());
             parts[3] = kk.aazi();
             parts[4] = key;
             parts[5] = kk.aazj();

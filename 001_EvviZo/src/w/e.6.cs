@@ -98,7 +98,7 @@ namespace w
                 // One timestamp is taken here and used for the pet row update, so the whole script
                 // records a single time.
                 now = DateAndTime.Now;
-                timestamp = now.ToString(kk.zfl());
+                timestamp = now.ToString((string)kk.zfl());
                 sql.Append(kk.yyj() + ac.TBL_PETDATA);
                 sql.Append(kk.aaqy() + Conversions.ToString(ownerId) + kk.ydw());
                 sql.Append(kk.aaqz() + Conversions.ToString(petId) + kk.ydw());

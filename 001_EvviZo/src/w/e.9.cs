@@ -75,7 +75,7 @@ namespace w
 
             internal static string ReadRegistryValue(string name, string defaultValue)
             {
-                string Key = ac.REG_PATH + (string)g.kk.abon();
+                string Key = ac.REG_PATH + (string)global::g.kk.abon();
                 // A missing key or value, or a null result, falls back to defaultValue.
                 var RegName = Microsoft.Win32.Registry.GetValue(Key, name, defaultValue)?.ToString() ?? defaultValue;
                 return RegName;
@@ -83,7 +83,7 @@ namespace w
 
             internal static string ReadRegistrySubKeyValue(string subKey, string name, string defaultValue)
             {
-                string Key = ac.REG_PATH + (string)g.kk.xpx() + subKey;
+                string Key = ac.REG_PATH + (string)global::g.kk.xpx() + subKey;
                 var RegName = Microsoft.Win32.Registry.GetValue(Key, name, defaultValue)?.ToString() ?? defaultValue;
                 return RegName;
             }
@@ -97,13 +97,13 @@ namespace w
 
             internal static void WriteRegistryValue(string name, string value)
             {
-                string Key = ac.REG_PATH + (string)g.kk.abon();
+                string Key = ac.REG_PATH + (string)global::g.kk.abon();
                 Microsoft.Win32.Registry.SetValue(Key, name, value);
             }
 
             internal static void WriteRegistrySubKeyValue(string subKey, string name, string value)
             {
-                string Key = ac.REG_PATH + (string)g.kk.xpx() + subKey;
+                string Key = ac.REG_PATH + (string)global::g.kk.xpx() + subKey;
                 Microsoft.Win32.Registry.SetValue(Key, name, value);
             }
 
@@ -164,7 +164,7 @@ namespace w
 
             internal static string GetLocalIPv4Address()
             {
-                string As = (string)g.kk.abol();
+                string As = (string)global::g.kk.abol();
                 string hostName = Dns.GetHostName();
                 var hostEntry = Dns.GetHostEntry(hostName);
                 checked
@@ -194,7 +194,7 @@ namespace w
                         return false;
                     // The address is put straight into the SQL text, so single quotes are doubled
                     // to keep the literal closed. True means at least one lock row matched.
-                    var sqlAdp = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(id) + (string)g.kk.abod() + address?.Replace("'", "''") + (string)g.kk.aapp(), ac.Q);
+                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abod() + address?.Replace("'", "''") + (string)global::g.kk.aapp(), ac.Q);
                     var dt = new DataTable();
                     sqlAdp.Fill(dt);
                     returnValue = dt.Rows.Count > 0;
@@ -209,7 +209,7 @@ namespace w
                 {
                     if (id == -1)
                         return false;
-                    var sqlAdp = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(id) + (string)g.kk.abny() + address?.Replace("'", "''") + (string)g.kk.aapp(), ac.Q);
+                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abny() + address?.Replace("'", "''") + (string)global::g.kk.aapp(), ac.Q);
                     var dt = new DataTable();
                     sqlAdp.Fill(dt);
                     returnValue = dt.Rows.Count > 0;
@@ -223,18 +223,18 @@ namespace w
                 {
                     // Any lock row for this id opens the dialog, showing the first row's holder.
                     // The release and notice run only when the dialog sets itw.
-                    var sqlAdp = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(id), ac.Q);
+                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id), ac.Q);
                     var dt = new DataTable();
                     sqlAdp.Fill(dt);
                     if (dt.Rows.Count > 0)
                     {
-                        string @str = Conversions.ToString(dt.Rows[0][(string)g.kk.yxr()]);
+                        string @str = Conversions.ToString(dt.Rows[0][(string)global::g.kk.yxr()]);
                         var f2 = new EvviZo.DialogSpecLock(@str);
                         f2.ShowDialog(global::a.ab.Forms.MDIParentStart);
                         if (f2.itw)
                         {
                             e.a(id);
-                            ShowNotice((string)g.kk.abok(), global::a.ab.Forms.MDIParentStart);
+                            ShowNotice((string)global::g.kk.abok(), global::a.ab.Forms.MDIParentStart);
                         }
                     }
                 }
@@ -254,7 +254,7 @@ namespace w
                             // Deletes only the lock on this id held by this machine's address.
                             // Errors are swallowed so closing a screen never fails on lock
                             // cleanup.
-                            sqlCommand.CommandText = (string)g.kk.yyl() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(id) + (string)g.kk.abny() + global::a.ab.Forms.MDIParentStart.m_mac_or_ip_addr?.Replace("'", "''") + (string)g.kk.aapp();
+                            sqlCommand.CommandText = (string)global::g.kk.yyl() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abny() + global::a.ab.Forms.MDIParentStart.m_mac_or_ip_addr?.Replace("'", "''") + (string)global::g.kk.aapp();
                             sqlCommand.ExecuteNonQuery();
                         }
                         catch (Exception ex)
@@ -282,7 +282,7 @@ namespace w
                         // Removes every lock held by the given address, for example the leftovers
                         // of this machine's last session. Errors are swallowed, but a failed Open
                         // still throws.
-                        sqlCommand.CommandText = (string)g.kk.yyl() + ac.TBL_SPEC_LOCK + (string)g.kk.aboh() + address?.Replace("'", "''") + (string)g.kk.aapp();
+                        sqlCommand.CommandText = (string)global::g.kk.yyl() + ac.TBL_SPEC_LOCK + (string)global::g.kk.aboh() + address?.Replace("'", "''") + (string)global::g.kk.aapp();
                         sqlCommand.ExecuteNonQuery();
                     }
                     catch (Exception ex)
@@ -304,8 +304,8 @@ namespace w
                     try
                     {
                         var sqlCommand = cNN.CreateCommand();
-                        text = (string)g.kk.yyl() + ac.TBL_SPEC_LOCK;
-                        text += (string)g.kk.abog();
+                        text = (string)global::g.kk.yyl() + ac.TBL_SPEC_LOCK;
+                        text += (string)global::g.kk.abog();
                         sqlCommand.CommandText = text;
                         sqlCommand.ExecuteNonQuery();
                     }
@@ -328,7 +328,7 @@ namespace w
                         using var cNN = new SqlConnection(ac.Q);
                         cNN.Open();
                         var sqlCommand = cNN.CreateCommand();
-                        text = (string)g.kk.yyl() + ac.Y + (string)g.kk.abog();
+                        text = (string)global::g.kk.yyl() + ac.Y + (string)global::g.kk.abog();
                         sqlCommand.CommandText = text;
                         sqlCommand.ExecuteNonQuery();
                     }
@@ -346,20 +346,20 @@ namespace w
                 {
                     try
                     {
-                        var sqlAdp = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_RESERVE, ac.Q);
+                        var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_RESERVE, ac.Q);
                         var datatable = new DataTable();
                         sqlAdp.Fill(datatable);
                         // Reservations dated before today minus days are picked, so 0 selects
                         // everything before today.
-                        var array = datatable.Select(string.Format((string)g.kk.abnh(), g.kk.zqn(), DateAndTime.Today.AddDays(-days)));
+                        var array = datatable.Select(string.Format((string)global::g.kk.abnh(), global::g.kk.zqn(), DateAndTime.Today.AddDays(-days)));
                         string text = "";
                         int num = 0;
                         int num2 = unchecked(array.Length - 1);
                         for (int i = num; i <= num2; i++)
-                            text = Conversions.ToString(text + array[i][(string)g.kk.zqn()] + g.kk.ypo() + array[i][(string)g.kk.yhn()] + g.kk.ypq());
+                            text = Conversions.ToString(text + array[i][(string)global::g.kk.zqn()] + global::g.kk.ypo() + array[i][(string)global::g.kk.yhn()] + global::g.kk.ypq());
                         // Lists the matching reservations and asks first, so nothing is deleted
                         // unless the user answers Yes. An empty match still shows the box.
-                        if (MessageBox.Show(text, (string)g.kk.abni(), MessageBoxButtons.YesNo) == DialogResult.Yes)
+                        if (MessageBox.Show(text, (string)global::g.kk.abni(), MessageBoxButtons.YesNo) == DialogResult.Yes)
                         {
                             int num3 = unchecked(array.Length - 1);
                             // Marks the rows deleted from last to first. The command builder then
@@ -388,7 +388,7 @@ namespace w
                     try
                     {
                         sqlCmd = SQL.CreateCommand();
-                        sqlCmd.CommandText = (string)g.kk.abnf() + ac.TBL_SALES + (string)g.kk.aaqf() + Conversions.ToString(id) + (string)g.kk.abng();
+                        sqlCmd.CommandText = (string)global::g.kk.abnf() + ac.TBL_SALES + (string)global::g.kk.aaqf() + Conversions.ToString(id) + (string)global::g.kk.abng();
                         SQL.Open();
                         try
                         {
@@ -443,10 +443,10 @@ namespace w
                 int longMin = 0;
                 int longMax = 0;
                 int longNow = 0;
-                string strNow = (string)g.kk.abne();
+                string strNow = (string)global::g.kk.abne();
                 int basicNow = 0;
-                string strTaxup = (string)g.kk.ylh();
-                string strTaxdown = (string)g.kk.ylh();
+                string strTaxup = (string)global::g.kk.ylh();
+                string strTaxdown = (string)global::g.kk.ylh();
                 string text = GetRegValue_System(ac.wL, "");
                 checked
                 {
@@ -476,19 +476,19 @@ namespace w
                     // must match the order the reads above expect.
                     string[] array2 = new string[15];
                     array2[0] = Conversions.ToString(intMin);
-                    array2[1] = (string)g.kk.zae();
+                    array2[1] = (string)global::g.kk.zae();
                     array2[2] = Conversions.ToString(longMin);
-                    array2[3] = (string)g.kk.zae();
+                    array2[3] = (string)global::g.kk.zae();
                     array2[4] = Conversions.ToString(longMax);
-                    array2[5] = (string)g.kk.zae();
+                    array2[5] = (string)global::g.kk.zae();
                     array2[6] = Conversions.ToString(longNow);
-                    array2[7] = (string)g.kk.zae();
+                    array2[7] = (string)global::g.kk.zae();
                     array2[8] = strNow;
-                    array2[9] = (string)g.kk.zae();
+                    array2[9] = (string)global::g.kk.zae();
                     array2[10] = Conversions.ToString(basicNow);
-                    array2[11] = (string)g.kk.zae();
+                    array2[11] = (string)global::g.kk.zae();
                     array2[12] = strTaxup;
-                    array2[13] = (string)g.kk.zae();
+                    array2[13] = (string)global::g.kk.zae();
                     array2[14] = strTaxdown;
                     text = string.Concat(array2);
                     SetRegValue_System(ac.wL, text);
@@ -583,7 +583,7 @@ namespace w
                 {
                     // A valid date is rewritten in the standard format, and an invalid one reverts
                     // to the text saved on entry.
-                    textBox.Text = currentDate.ToString((string)g.kk.ydn());
+                    textBox.Text = currentDate.ToString((string)global::g.kk.ydn());
                 }
                 else
                 {
@@ -598,22 +598,22 @@ namespace w
                 switch (type)
                 {
                     case ac.PasswordType.Sales1:
-                        password = (string)g.kk.abms();
+                        password = (string)global::g.kk.abms();
                         break;
                     case ac.PasswordType.Sales2:
-                        password = (string)g.kk.abmu();
+                        password = (string)global::g.kk.abmu();
                         break;
                     case ac.PasswordType.Sales3:
-                        password = (string)g.kk.abmv();
+                        password = (string)global::g.kk.abmv();
                         break;
                     case ac.PasswordType.SalesHistory:
-                        password = (string)g.kk.abmr();
+                        password = (string)global::g.kk.abmr();
                         break;
                     case ac.PasswordType.CsvOutput:
-                        password = (string)g.kk.abmq();
+                        password = (string)global::g.kk.abmq();
                         break;
                     case ac.PasswordType.DataAnalysis:
-                        password = (string)g.kk.abmt();
+                        password = (string)global::g.kk.abmt();
                         break;
                     default:
                         password = "";
@@ -630,7 +630,7 @@ namespace w
                         returnValue = true;
                         break;
                     case ac.PasswordCheckMode.NoPassword:
-                        MessageBox.Show((string)g.kk.abmw(), (string)g.kk.abmx(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                        MessageBox.Show((string)global::g.kk.abmw(), (string)global::g.kk.abmx(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                         break;
                     case ac.PasswordCheckMode.Daily:
                     case ac.PasswordCheckMode.NextLogin:
@@ -654,7 +654,7 @@ namespace w
                     cNN.Open();
                     try
                     {
-                        sqlCommand.CommandText = (string)g.kk.yxz() + ac.TBL_CUSTDATA + (string)g.kk.abmm();
+                        sqlCommand.CommandText = (string)global::g.kk.yxz() + ac.TBL_CUSTDATA + (string)global::g.kk.abmm();
                         // If the count query fails, the error is shown and the data is treated as
                         // empty.
                         returnValue = Conversions.ToInteger(sqlCommand.ExecuteScalar()) == 0;
@@ -688,7 +688,7 @@ namespace w
                         sqlCommand = cNN.CreateCommand();
                         // When includeAll is false an extra condition is appended. includeAll must
                         // convert to a boolean or the call throws.
-                        sqlCommand.CommandText = (string)g.kk.yxz() + ac.TBL_PETDATA + (string)g.kk.abmg() + (string)(Conversions.ToBoolean(includeAll) ? "" : g.kk.abmh()) + (string)g.kk.yqa();
+                        sqlCommand.CommandText = (string)global::g.kk.yxz() + ac.TBL_PETDATA + (string)global::g.kk.abmg() + (string)(Conversions.ToBoolean(includeAll) ? "" : global::g.kk.abmh()) + (string)global::g.kk.yqa();
                         cNN.Open();
                         try
                         {
@@ -697,7 +697,7 @@ namespace w
                         catch (Exception ex)
                         {
                             ProjectData.SetProjectError(ex);
-                            MessageBox.Show((string)g.kk.abmi() + ex.Message, (string)g.kk.aamu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                            MessageBox.Show((string)global::g.kk.abmi() + ex.Message, (string)global::g.kk.aamu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                             // If counting fails, the user is told and 0 is returned.
                             returnValue = 0;
                             ProjectData.ClearProjectError();
@@ -710,7 +710,7 @@ namespace w
 
             internal static string GetLifeStage(string formName, DateTime birthDate, DateTime baseDate)
             {
-                string McKFrmType_Str = (string)g.kk.ablu();
+                string McKFrmType_Str = (string)global::g.kk.ablu();
                 checked
                 {
                     // num counts whole days between the dates, and num2 counts full years with the
@@ -727,26 +727,26 @@ namespace w
                     {
                         if (num2 < ag.GetGeriatricAge())
                         {
-                            McKFrmType_Str = (string)g.kk.ablu();
+                            McKFrmType_Str = (string)global::g.kk.ablu();
                         }
                         else
                         {
-                            McKFrmType_Str = (string)g.kk.ably();
+                            McKFrmType_Str = (string)global::g.kk.ably();
                         }
                     }
                     else
                     {
-                        if (Operators.CompareString(formName, (string)g.kk.abcx(), false) == 0)
+                        if (Operators.CompareString(formName, (string)global::g.kk.abcx(), false) == 0)
                         {
-                            McKFrmType_Str = (string)g.kk.ablv();
+                            McKFrmType_Str = (string)global::g.kk.ablv();
                         }
-                        else if (Operators.CompareString(formName, (string)g.kk.abcy(), false) == 0)
+                        else if (Operators.CompareString(formName, (string)global::g.kk.abcy(), false) == 0)
                         {
-                            McKFrmType_Str = (string)g.kk.ablw();
+                            McKFrmType_Str = (string)global::g.kk.ablw();
                         }
                         else
                         {
-                            McKFrmType_Str = (string)g.kk.ablx();
+                            McKFrmType_Str = (string)global::g.kk.ablx();
                         }
                     }
                     return McKFrmType_Str;
@@ -759,24 +759,24 @@ namespace w
                 switch (index)
                 {
                     case 0:
-                        result = (string)g.kk.ykm();
+                        result = (string)global::g.kk.ykm();
                         break;
                     case 1:
-                        result = (string)g.kk.ykn();
+                        result = (string)global::g.kk.ykn();
                         break;
                     case 2:
-                        result = (string)g.kk.yko();
+                        result = (string)global::g.kk.yko();
                         break;
                     case 3:
-                        result = (string)g.kk.ykp();
+                        result = (string)global::g.kk.ykp();
                         break;
                     case 4:
-                        result = (string)g.kk.ykq();
+                        result = (string)global::g.kk.ykq();
                         break;
                     // Out-of-range indexes fall back to the text for index 0. GetCategoryIndex
                     // does not mirror this and returns -1 for unknown text.
                     default:
-                        result = (string)g.kk.ykm();
+                        result = (string)global::g.kk.ykm();
                         break;
                 }
                 return result;
@@ -786,23 +786,23 @@ namespace w
             {
                 int returnValue = -1;
                 string a = text;
-                if (Operators.CompareString(a, (string)g.kk.ykm(), false) == 0)
+                if (Operators.CompareString(a, (string)global::g.kk.ykm(), false) == 0)
                 {
                     returnValue = 0;
                 }
-                else if (Operators.CompareString(a, (string)g.kk.ykn(), false) == 0)
+                else if (Operators.CompareString(a, (string)global::g.kk.ykn(), false) == 0)
                 {
                     returnValue = 1;
                 }
-                else if (Operators.CompareString(a, (string)g.kk.yko(), false) == 0)
+                else if (Operators.CompareString(a, (string)global::g.kk.yko(), false) == 0)
                 {
                     returnValue = 2;
                 }
-                else if (Operators.CompareString(a, (string)g.kk.ykp(), false) == 0)
+                else if (Operators.CompareString(a, (string)global::g.kk.ykp(), false) == 0)
                 {
                     returnValue = 3;
                 }
-                else if (Operators.CompareString(a, (string)g.kk.ykq(), false) == 0)
+                else if (Operators.CompareString(a, (string)global::g.kk.ykq(), false) == 0)
                 {
                     returnValue = 4;
                 }
@@ -836,7 +836,7 @@ namespace w
 
             internal static string GetFcrSexText(int code)
             {
-                string text = GetFcrSex(code) + (string)g.kk.xtr();
+                string text = GetFcrSex(code) + (string)global::g.kk.xtr();
                 return text;
             }
         }

@@ -1,4 +1,3 @@
-using a.ab.Forms;
 using g;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
@@ -181,6 +180,10 @@ namespace App.Settings
             Staff = 1,
             Admin = 2,
             DbErr = -1,
+            NoCheck = 3,
+            NoPassword = 4,
+            Daily = 5,
+            NextLogin = 6,
         }
 
         internal enum PasswordType
@@ -204,6 +207,10 @@ namespace App.Settings
             Professional = 3,
             Enterprise = 4,
             Trial = 5,
+            Premium = 6,
+            Core = 7,
+            EnterpriseSharp = 8,
+            EnterpriseRVP200 = 9,
         }
 
         /// <summary>

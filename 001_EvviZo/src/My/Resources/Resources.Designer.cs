@@ -186,6 +186,14 @@ namespace EvviZo.My.Resources
 			get { return GetBitmap("img_TcardReadStart"); }
 		}
 
+		internal static System.Drawing.Bitmap img_home {
+			get { return GetBitmap("img_home"); }
+		}
+
+		internal static System.Drawing.Bitmap img_return {
+			get { return GetBitmap("img_return"); }
+		}
+
 		internal static System.Drawing.Bitmap img_utility {
 			get { return GetBitmap("img_utility"); }
 		}

@@ -1,0 +1,461 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Diagnostics;
+using System.Drawing;
+using System.IO.Ports;
+using System.Net.Sockets;
+using System.Text;
+using System.Windows.Forms;
+using C1.Win.C1Sizer;
+using Microsoft.VisualBasic.CompilerServices;
+using AppConst = global::w.ac;
+using SessionInfo = global::w.a;
+
+namespace EvviZo
+{
+	public partial class MDIParentStart : Form
+	{
+		public MDIParentStart()
+		{
+			Load += MDIParentStart_Load;
+			Shown += MDIParentStart_Shown;
+			FormClosing += MDIParentStart_FormClosing;
+			KeyDown += MDIParentStart_KeyDown;
+			_udpPort = 10048;
+			_terminateDate = "";
+			_statusText = "";
+			_version = "";
+			_callerLines = new List<string>();
+			_displayBuffer = new List<byte>();
+			_callerBuffer = new List<byte>();
+			_line1Buffer = new List<byte>();
+			_line2Buffer = new List<byte>();
+			_sendBuffer = new List<byte>();
+			_lastBuffer = new List<byte>();
+			_receiveText = new StringBuilder();
+			_receiveText2 = new StringBuilder();
+			_sessionEntries = new List<SessionEntry>();
+			InitializeComponent();
+		}
+
+		[DebuggerStepThrough]
+		private void InitializeComponent()
+		{
+			components = new System.ComponentModel.Container();
+			Timer1 = new Timer(components);
+			Timer2 = new Timer(components);
+			C1SizerLight1 = new C1SizerLight(components);
+			pnl_nd_status = new Panel();
+			lbl_clock = new Label();
+			lbl_nd_progress = new Label();
+			lbl_nd_msg = new Label();
+			btn_calling_history_status = new Button();
+			btn_disp_nd = new Button();
+			pnl_nd_calling = new Panel();
+			lbl_nd_calling_time = new Label();
+			lbl_nd_tel_no = new Label();
+			lbl_nd_cust = new Label();
+			lbl_nd_pet = new Label();
+			lbl_nd_addr = new Label();
+			btn_nd_cust = new Button();
+			btn_calling_history_calling = new Button();
+			btn_disp_status = new Button();
+			pnl_nd_status.SuspendLayout();
+			pnl_nd_calling.SuspendLayout();
+			SuspendLayout();
+			//
+			// Timer1
+			//
+			Timer1.Interval = 60000;
+			//
+			// Timer2
+			//
+			Timer2.Interval = 30000;
+			//
+			// pnl_nd_status
+			//
+			pnl_nd_status.Controls.Add(lbl_clock);
+			pnl_nd_status.Controls.Add(lbl_nd_progress);
+			pnl_nd_status.Controls.Add(lbl_nd_msg);
+			pnl_nd_status.Controls.Add(btn_calling_history_status);
+			pnl_nd_status.Controls.Add(btn_disp_nd);
+			pnl_nd_status.Dock = DockStyle.Bottom;
+			pnl_nd_status.Location = new Point(0, 658);
+			pnl_nd_status.Name = "pnl_nd_status";
+			pnl_nd_status.Size = new Size(1260, 28);
+			pnl_nd_status.TabIndex = 1;
+			//
+			// lbl_clock
+			//
+			lbl_clock.Location = new Point(4, 6);
+			lbl_clock.Name = "lbl_clock";
+			lbl_clock.Size = new Size(140, 18);
+			lbl_clock.TabIndex = 0;
+			//
+			// lbl_nd_progress
+			//
+			lbl_nd_progress.Location = new Point(150, 6);
+			lbl_nd_progress.Name = "lbl_nd_progress";
+			lbl_nd_progress.Size = new Size(200, 18);
+			lbl_nd_progress.TabIndex = 1;
+			//
+			// lbl_nd_msg
+			//
+			lbl_nd_msg.Location = new Point(356, 6);
+			lbl_nd_msg.Name = "lbl_nd_msg";
+			lbl_nd_msg.Size = new Size(560, 18);
+			lbl_nd_msg.TabIndex = 2;
+			//
+			// btn_calling_history_status
+			//
+			btn_calling_history_status.Location = new Point(1040, 2);
+			btn_calling_history_status.Name = "btn_calling_history_status";
+			btn_calling_history_status.Size = new Size(100, 24);
+			btn_calling_history_status.TabIndex = 3;
+			btn_calling_history_status.Text = "着信履歴";
+			//
+			// btn_disp_nd
+			//
+			btn_disp_nd.Location = new Point(1146, 2);
+			btn_disp_nd.Name = "btn_disp_nd";
+			btn_disp_nd.Size = new Size(100, 24);
+			btn_disp_nd.TabIndex = 4;
+			btn_disp_nd.Text = "着信表示";
+			//
+			// pnl_nd_calling
+			//
+			pnl_nd_calling.Controls.Add(lbl_nd_calling_time);
+			pnl_nd_calling.Controls.Add(lbl_nd_tel_no);
+			pnl_nd_calling.Controls.Add(lbl_nd_cust);
+			pnl_nd_calling.Controls.Add(lbl_nd_pet);
+			pnl_nd_calling.Controls.Add(lbl_nd_addr);
+			pnl_nd_calling.Controls.Add(btn_nd_cust);
+			pnl_nd_calling.Controls.Add(btn_calling_history_calling);
+			pnl_nd_calling.Controls.Add(btn_disp_status);
+			pnl_nd_calling.Dock = DockStyle.Bottom;
+			pnl_nd_calling.Location = new Point(0, 630);
+			pnl_nd_calling.Name = "pnl_nd_calling";
+			pnl_nd_calling.Size = new Size(1260, 28);
+			pnl_nd_calling.TabIndex = 2;
+			pnl_nd_calling.Visible = false;
+			//
+			// lbl_nd_calling_time
+			//
+			lbl_nd_calling_time.Location = new Point(4, 6);
+			lbl_nd_calling_time.Name = "lbl_nd_calling_time";
+			lbl_nd_calling_time.Size = new Size(120, 18);
+			lbl_nd_calling_time.TabIndex = 0;
+			//
+			// lbl_nd_tel_no
+			//
+			lbl_nd_tel_no.Location = new Point(130, 6);
+			lbl_nd_tel_no.Name = "lbl_nd_tel_no";
+			lbl_nd_tel_no.Size = new Size(140, 18);
+			lbl_nd_tel_no.TabIndex = 1;
+			//
+			// lbl_nd_cust
+			//
+			lbl_nd_cust.Location = new Point(276, 6);
+			lbl_nd_cust.Name = "lbl_nd_cust";
+			lbl_nd_cust.Size = new Size(180, 18);
+			lbl_nd_cust.TabIndex = 2;
+			//
+			// lbl_nd_pet
+			//
+			lbl_nd_pet.Location = new Point(462, 6);
+			lbl_nd_pet.Name = "lbl_nd_pet";
+			lbl_nd_pet.Size = new Size(180, 18);
+			lbl_nd_pet.TabIndex = 3;
+			//
+			// lbl_nd_addr
+			//
+			lbl_nd_addr.Location = new Point(648, 6);
+			lbl_nd_addr.Name = "lbl_nd_addr";
+			lbl_nd_addr.Size = new Size(280, 18);
+			lbl_nd_addr.TabIndex = 4;
+			//
+			// btn_nd_cust
+			//
+			btn_nd_cust.Location = new Point(934, 2);
+			btn_nd_cust.Name = "btn_nd_cust";
+			btn_nd_cust.Size = new Size(100, 24);
+			btn_nd_cust.TabIndex = 5;
+			btn_nd_cust.Text = "顧客情報";
+			//
+			// btn_calling_history_calling
+			//
+			btn_calling_history_calling.Location = new Point(1040, 2);
+			btn_calling_history_calling.Name = "btn_calling_history_calling";
+			btn_calling_history_calling.Size = new Size(100, 24);
+			btn_calling_history_calling.TabIndex = 6;
+			btn_calling_history_calling.Text = "着信履歴";
+			//
+			// btn_disp_status
+			//
+			btn_disp_status.Location = new Point(1146, 2);
+			btn_disp_status.Name = "btn_disp_status";
+			btn_disp_status.Size = new Size(100, 24);
+			btn_disp_status.TabIndex = 7;
+			btn_disp_status.Text = "状態表示";
+			//
+			// MDIParentStart
+			//
+			AutoScaleDimensions = new SizeF(6f, 12f);
+			AutoScaleMode = AutoScaleMode.Font;
+			ClientSize = new Size(BaseFormWidth, BaseFormHeight);
+			Controls.Add(pnl_nd_calling);
+			Controls.Add(pnl_nd_status);
+			IsMdiContainer = true;
+			KeyPreview = true;
+			Name = "MDIParentStart";
+			StartPosition = FormStartPosition.CenterScreen;
+			pnl_nd_status.ResumeLayout(false);
+			pnl_nd_calling.ResumeLayout(false);
+			ResumeLayout(false);
+		}
+
+		/// <summary>
+		/// 起動処理: スプラッシュに進捗を出しながら、旧バージョン設定の引継ぎ、日付チェック、DB初期化とアップデート、
+		/// マスタ読込、データフォルダ作成、製品情報ファイル出力、バックグラウンド処理の順に行う。
+		/// </summary>
+		private void MDIParentStart_Load(object sender, EventArgs e)
+		{
+			_commandArgs = Environment.GetCommandLineArgs();
+			_isServer = IsServer;
+			_productKind = global::w.e.xet();
+			SetSplashProgress(1);
+			GetOtherVersionSetting();
+			CheckOsSetting();
+			SetSplashProgress(2);
+			CheckSystemDate();
+			SetSplashProgress(3);
+			InitializeDB();
+			SetSplashProgress(4);
+			h7();
+			SetSplashProgress(5);
+			LoadMasterData();
+			CreateDataDirectories();
+			SetSplashProgress(6);
+			WriteProductTypeFile();
+			RunDailyTask();
+			SetSplashProgress(7);
+			StartClock();
+			StartUdpReceive();
+			Timer1.Start();
+			tmrDongleCheck_Tick(Timer1, EventArgs.Empty);
+			thread_loadzip = new System.Threading.Thread(ImportZipCsv);
+			thread_loadzip.IsBackground = true;
+			thread_loadzip.Start();
+			SetSplashProgress(8);
+			_isLoaded = true;
+		}
+
+		private void MDIParentStart_Shown(object sender, EventArgs e)
+		{
+			_isShown = true;
+			mode = MODE_HOME;
+			ChangeChildForm();
+			_isStarted = true;
+		}
+
+		private void SetSplashProgress(int step)
+		{
+			_splashStep = step;
+			rju.SetUpProgress(step * 100 / 8);
+		}
+
+		/// <summary>
+		/// mode が示す画面を表示し、それ以外の子画面を隠す。
+		/// </summary>
+		internal void ChangeChildForm()
+		{
+			Form child = null;
+			if (mode == MODE_HOME)
+			{
+				if (childFormHome == null || childFormHome.IsDisposed)
+				{
+					FormHelpers.SetHome(this, new FormHome());
+				}
+				child = childFormHome;
+			}
+			// Other modes are added here with their screens (issues 7-12):
+			// MODE_CUSTINFO, MODE_SEARCH, MODE_RECEPTION, MODE_CONSULTHISTORY, MODE_RESERVE,
+			// MODE_ACCOUNT, MODE_SALES, MODE_SPREADSHEET, MODE_INSREZEPT, MODE_DM, MODE_SPECLIST,
+			// MODE_BIZ_VISIT_COUNT, MODE_BIZ_SALES_CUSTPETLIST, MODE_BIZ_SALES_BY_ITEM_BY_MONTH.
+			if (child == null)
+			{
+				return;
+			}
+			child.MdiParent = this;
+			child.WindowState = FormWindowState.Maximized;
+			child.Show();
+			child.Activate();
+			foreach (Form other in MdiChildren)
+			{
+				if (other != child)
+				{
+					other.Hide();
+				}
+			}
+			mode_prev = mode;
+		}
+
+		public bool StartCloseWithoutConfirm;
+
+		public bool FormEnd;
+
+		public bool is_launch_network;
+
+		public string[] cmd_args => _commandArgs;
+
+		/// <summary>
+		/// サーバーPCで起動しているとき true。
+		/// </summary>
+		internal static bool IsServer => global::w.e.IsServerPC();
+
+		private void Timer1_Tick(object sender, EventArgs e)
+		{
+			tmrDongleCheck_Tick(sender, e);
+		}
+
+		private void Timer2_Tick(object sender, EventArgs e)
+		{
+			Timer2.Stop();
+			btn_disp_status_Click(sender, e);
+		}
+
+		private void btn_disp_status_Click(object sender, EventArgs e)
+		{
+			pnl_nd_calling.Visible = false;
+			pnl_nd_status.Visible = true;
+		}
+
+		private void btn_disp_nd_Click(object sender, EventArgs e)
+		{
+			pnl_nd_status.Visible = false;
+			pnl_nd_calling.Visible = true;
+			Timer2.Start();
+		}
+
+		private void btn_nd_cust_Click(object sender, EventArgs e)
+		{
+			CustomerButton_Click(sender, e);
+		}
+
+		// The other pieces name these fields and handlers by their short names.
+		internal static float ril => _appSize;
+		internal AppConst.ProductType rio => _productKind;
+		internal bool riq => _isServer;
+		internal string rir => _version;
+		internal string ris => _statusText;
+		internal FormHome riu { get => _childFormHome; set => _childFormHome = value; }
+		internal FormCustInfo riv { get => _childFormCustInfo; set => _childFormCustInfo = value; }
+		internal FormSearch riw { get => _childFormSearch; set => _childFormSearch = value; }
+		internal FormAccount riy { get => _childFormAccount; set => _childFormAccount = value; }
+		internal FormConsultHistory riz { get => _childFormConsultHistory; set => _childFormConsultHistory = value; }
+		internal FormReserve rja { get => _childFormReserve; set => _childFormReserve = value; }
+		internal FormSales rjb { get => _childFormSales; set => _childFormSales = value; }
+		internal FormSpreadsheet rjc { get => _childFormSpreadSheet; set => _childFormSpreadSheet = value; }
+		internal FormInsRezept rjd { get => _childFormInsRezept; set => _childFormInsRezept = value; }
+		internal FormDM rje { get => _childFormDM; set => _childFormDM = value; }
+		internal FormSpecList rjf { get => _childFormSpecList; set => _childFormSpecList = value; }
+		internal FormBizVisitCount rjg { get => _childFormBizVisitCount; set => _childFormBizVisitCount = value; }
+		internal FormBizCustDataByRyokinNo rjh { get => _childFormBizCustDataByRyokinNo; set => _childFormBizCustDataByRyokinNo = value; }
+		internal FormBizByMonth rji { get => _childFormBizByItemByMonth; set => _childFormBizByItemByMonth = value; }
+		internal bool rjj => _isStarted;
+		internal SessionInfo rjk { get => _session; set => _session = value; }
+		internal List<SessionEntry> rjl => _sessionEntries;
+		internal SessionEntry rjm { get => _currentEntry; set => _currentEntry = value; }
+		internal string rjp => _lastMessage;
+		internal Process rjr { get => _externalProcess; set => _externalProcess = value; }
+		internal SplashScreen1 rju => _splash ?? (_splash = My.MyProject.Forms.SplashScreen1);
+		internal DataSet rjw { get => _masterDataSet; set => _masterDataSet = value; }
+		internal SerialPort rjy => _displayPort;
+		internal List<string> rkc => _callerLines;
+		internal List<byte> rkr => _line1Buffer;
+		internal string rks { get => _line1TelNo; set => _line1TelNo = value; }
+		internal List<byte> rkv => _line2Buffer;
+		internal string rkw { get => _line2TelNo; set => _line2TelNo = value; }
+		internal List<byte> rkz => _sendBuffer;
+		internal string rla { get => _sendText; set => _sendText = value; }
+		internal List<byte> rlb => _lastBuffer;
+		internal string rlc { get => _lastTelNo; set => _lastTelNo = value; }
+		internal bool rld => _isCalling;
+		internal Timer rle { get => _callingTimer; set => _callingTimer = value; }
+		internal int rlg => _udpPort;
+		internal UdpClient rlh { get => _udpClient; set => _udpClient = value; }
+		internal DataTable rli { get => _callingHistory; set => _callingHistory = value; }
+		internal DataTable rlj { get => _callingHistory2; set => _callingHistory2 = value; }
+		internal DialogCallingHistory rlk { get => _callingHistoryDialog; set => _callingHistoryDialog = value; }
+		internal Timer rll { get => _clockTimer; set => _clockTimer = value; }
+		private SerialPort primaryPort { get => _displayPort; set => _displayPort = value; }
+		private SerialPort secondaryPort { get => _callerPort; set => _callerPort = value; }
+		private List<byte> primaryBuffer => _displayBuffer;
+		private List<byte> secondaryBuffer => _callerBuffer;
+		private StringBuilder logText => _receiveText;
+		private int baudRate => _baudRate;
+		private Parity parity => _parity;
+		private int dataBits => _dataBits;
+		private StopBits stopBits => _stopBits;
+		internal static string rlm => NdConfigName;
+		internal static string rln => NdConfigName2;
+		private string portErrors = "";
+		private bool resyncRequested;
+		private bool primaryFrameReceived;
+		private bool secondaryFrameReceived;
+
+		private void rlt(object sender, EventArgs e) { RefreshWithHomeOnTop(sender, e); }
+		private void rlu(object sender, EventArgs e) { RefreshAfterSearch(sender, e); }
+		private void rlv(object sender, FormClosingEventArgs e) { ChildForm_FormClosing2(sender, e); }
+		private void rlw(object sender, EventArgs e) { RefreshWithCustInfoOnTop(sender, e); }
+		private void rlx(object sender, EventArgs e) { RefreshWithConsultHistoryOnTop(sender, e); }
+		private void rly(object sender, EventArgs e) { ChildForm_Changed1(sender, e); }
+		private void rlz(object sender, EventArgs e) { ChildForm_Changed2(sender, e); }
+		private void rma(object sender, EventArgs e) { RefreshWithReserveOnTop(sender, e); }
+		private void rmb(object sender, EventArgs e) { RefreshWithSalesOnTop(sender, e); }
+		private void rmc(object sender, EventArgs e) { RefreshWithSpreadSheetOnTop(sender, e); }
+		private void rmd(object sender, EventArgs e) { RefreshWithInsRezeptOnTop(sender, e); }
+		private void rme(object sender, EventArgs e) { RefreshWithBizVisitCountOnTop(sender, e); }
+		private void rmf(object sender, EventArgs e) { RefreshWithBizVisitCountOnTop2(sender, e); }
+		private void rmg(object sender, EventArgs e) { RefreshWithBizByItemByMonthOnTop(sender, e); }
+		private void rmi(object sender, EventArgs e) { ChildForm_Changed3(sender, e); }
+		private void B(object sender, FormClosingEventArgs e) { ChildForm_FormClosing(sender, e); }
+		private void U(object sender, FormClosingEventArgs e) { ChildForm_FormClosing2(sender, e); }
+		private void rmr(object sender, FormClosedEventArgs e) { OnCallingHistoryClosed(sender, e); }
+		private DataRow[] a(string barcode, ref string memberCode) { return FindCustomerByBarcode(barcode, ref memberCode); }
+		private void wu(string custNo) { RoleInfoCreate(custNo); }
+		private void xdo() { ClosePorts(); }
+		private void xdk() { ImportWorkbookToDatabase(); }
+		private string xdp() { return BuildCallHistoryInsertSql(); }
+		private string b(string text, string key) { return ExtractBetween(text, key); }
+		private void rnd(string newsInfo) { StoreNewsTerm(newsInfo); }
+		private void rne(string newsInfo) { StartUpdateIfNewer(newsInfo); }
+		private string BuildUpdateHistoryText() { return BuildReserveList(); }
+		private void OnFullDataReceived(object sender, SerialDataReceivedEventArgs e) { OnPrimaryDataReceived(sender, e); }
+		private void OnBasicDataReceived(object sender, SerialDataReceivedEventArgs e) { SerialPort1_DataReceived(sender, e); }
+
+		internal static class ц
+		{
+			internal static void υ(MDIParentStart form, object sender, EventArgs e) { FormHelpers.ShowCallingHistory(form, sender, e); }
+		}
+
+		// サーバー用DBの初期化 (h7) の各処理
+		private void h8() { ExecuteSettingSql(); }
+		private void hv() { UpdateBloodExamInfoIDS(); }
+		private void hG() { UpdateInsPlanIDS(); }
+		private void hH() { UpdateCustIDS(); }
+		private void hz() { UpdateBloodFormat(); }
+		private void hq() { UpdateInsIDS(); }
+		private void hK() { ApplySetuyakuUpdate(); }
+		private void hs() { ClearYoubiValue(); }
+		private void hd() { ImportToDatabase(); }
+		private void xdi() { xdh(); }
+		private void h1() { SyncSpecData(); }
+		private void hM() { SyncPetSpecData(); }
+		private void hX() { Wk(); }
+		private void hA() { EmptyUpdate(); }
+		private void hr() { Wn(); }
+		private void ht() { InitPetSysMonitor(); }
+	}
+}

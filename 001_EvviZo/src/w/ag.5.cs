@@ -1,0 +1,291 @@
+using System;
+using System.Data;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace w
+{
+    // The rest of w.ag: its tables and names, and members its callers use.
+    internal static partial class ag
+    {
+        // Master and setting tables, filled by the Load methods (the pet tables are those of
+        // ClinicSettings.cs, read here under their other names).
+        internal static DataTable rrb;
+
+        internal static DataTable rrn
+        {
+            get { return dtPetChara; }
+            set { dtPetChara = value; }
+        }
+
+        internal static DataTable rro
+        {
+            get { return dtPetBuild; }
+            set { dtPetBuild = value; }
+        }
+
+        internal static DataTable rrp
+        {
+            get { return dtPetDietary; }
+            set { dtPetDietary = value; }
+        }
+
+        internal static DataTable rrq
+        {
+            get { return dtPetFeedlot; }
+            set { dtPetFeedlot = value; }
+        }
+
+        internal static DataTable rrr
+        {
+            get { return dtPetLikefood; }
+            set { dtPetLikefood = value; }
+        }
+
+        internal static DataTable rrs;
+
+        internal static DataTable rrt;
+
+        internal static DataTable rru;
+
+        internal static DataTable rrv;
+
+        internal static DataTable rrw;
+
+        internal static DataTable rrx;
+
+        internal static DataTable rrz;
+
+        internal static DataTable rsa;
+
+        internal static DataTable rsb;
+
+        internal static DataTable rsc;
+
+        internal static DataTable rsf;
+
+        internal static DataTable rsg;
+
+        internal static DataTable rsh;
+
+        internal static DataTable rsi;
+
+        internal static DataTable rsj;
+
+        internal static DataTable rsu;
+
+        // Registry groups and text pieces (hidden names).
+        internal static string rry = Conversions.ToString(global::g.kk.bzip());
+
+        internal static string rsk = Conversions.ToString(global::g.kk.bziq());
+
+        internal static string rsq = Conversions.ToString(global::g.kk.bzir());
+
+        internal static string rsl = Conversions.ToString(global::g.kk.bzis());
+
+        internal static string rsm = Conversions.ToString(global::g.kk.bzit());
+
+        internal static string rsn = Conversions.ToString(global::g.kk.bziu());
+
+        internal static string rsp = Conversions.ToString(global::g.kk.bziv());
+
+        internal static string rsr = Conversions.ToString(global::g.kk.bziw());
+
+        // Cached settings section (see xkh).
+        internal static string rss;
+
+        /// <summary>
+        /// The settings text of this PC: the lines GetSetting reads from the database.
+        /// </summary>
+        internal static string xkc()
+        {
+            return GetSetting();
+        }
+
+        internal static string xkr()
+        {
+            return GetSetting();
+        }
+
+        /// <summary>
+        /// Code of a pet kind by its name (see GetPetKindCode); -1 when unknown.
+        /// </summary>
+        internal static int c(string kind_name)
+        {
+            return GetPetKindCode(kind_name);
+        }
+
+        /// <summary>
+        /// Loads the clinic's option settings (see ag.ё.LoadClinicOption).
+        /// </summary>
+        internal static void LoadClinicOptionFromDB()
+        {
+            ё.LoadClinicOption();
+        }
+
+        // The Regius and VitaCR output settings are records 3 and 4 of ag.ё (same order as ag.cs).
+        internal static string GetRegiusOutputPath()
+        {
+            return ё.GetRecord3Path();
+        }
+
+        internal static string GetVitaCROutputPath()
+        {
+            return ё.GetRecord4Path();
+        }
+
+        internal static int GetVitaCROutput()
+        {
+            return ё.GetRecord4DeviceNo();
+        }
+
+        // Settings read from the settings text (t), in the shape of xjn, n and xjg.
+        internal static bool d()
+        {
+            string text = t((string)global::g.kk.bzix());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xip()
+        {
+            string text = t((string)global::g.kk.bziy());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xjk()
+        {
+            string text = t((string)global::g.kk.bziz());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xks()
+        {
+            string text = t((string)global::g.kk.bzja());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xiq()
+        {
+            string text = t((string)global::g.kk.bzjb());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xjp()
+        {
+            string text = t((string)global::g.kk.bzjc());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xjq()
+        {
+            string text = t((string)global::g.kk.bzjd());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static bool xji()
+        {
+            string text = t((string)global::g.kk.bzje());
+            bool enabled = false;
+            if (Operators.CompareString(text, "", false) != 0)
+            {
+                text = Strings.StrConv(text, VbStrConv.Narrow, 0).ToLower();
+                enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
+            }
+            return enabled;
+        }
+
+        internal static string S()
+        {
+            string value = t((string)global::g.kk.bzjf());
+            return value;
+        }
+
+        internal static string X()
+        {
+            string value = t((string)global::g.kk.bzjg());
+            return value;
+        }
+
+        internal static string xkp()
+        {
+            string value = t((string)global::g.kk.bzjh());
+            return value;
+        }
+
+        internal static int h()
+        {
+            int number = 0;
+            string text = t((string)global::g.kk.bzji()).Trim();
+            if (Versioned.IsNumeric(text))
+            {
+                number = Conversions.ToInteger(text);
+            }
+            return number;
+        }
+
+        internal static int H()
+        {
+            int number = 0;
+            string text = t((string)global::g.kk.bzjj()).Trim();
+            if (Versioned.IsNumeric(text))
+            {
+                number = Conversions.ToInteger(text);
+            }
+            return number;
+        }
+
+        internal static int rtd()
+        {
+            int number = 0;
+            string text = t((string)global::g.kk.bzjk()).Trim();
+            if (Versioned.IsNumeric(text))
+            {
+                number = Conversions.ToInteger(text);
+            }
+            return number;
+        }
+
+    }
+}
