@@ -31,7 +31,7 @@ Public Class DialogPortNoSetting
         Me._portStrs = W.GetAvailableSerialPort()
         Me.bindc1fg()
 
-        For i = 0 To c1fg.Rows.Count - 1
+        For i As Integer = 0 To c1fg.Rows.Count - 1
             ' Unavailable rows carry the "(不可用)" suffix, so a current port that is in use never
             ' matches here. The grid's default row then stays selected.
             If CStr(c1fg(i, "port_no")) = _current_port_no Then
@@ -69,7 +69,7 @@ Public Class DialogPortNoSetting
         End With
 
         ' Only COM1 to COM15 are listed. Ports the system reports above COM15 never appear.
-        For i = 0 To 14
+        For i As Integer = 0 To 14
             Dim port_no_str As String = "COM" & (i + 1)
             ' AddItem fills cells in column order, so enable_tag must stay before port_no in the
             ' grid's columns.

@@ -385,6 +385,7 @@ Public Class DialogPvntFilaria
       sqlCmd.Transaction = conn.BeginTransaction()
       Try
         'Deleteの実行
+        AddFilaParameters(sqlCmd, insQueArr, delQueArr)
         sqlCmd.CommandText = del_sql_str(insQueArr)
         ' An empty statement is skipped, for example when there is nothing to change.
         If sqlCmd.CommandText <> "" Then sqlCmd.ExecuteNonQuery()

@@ -312,6 +312,7 @@ Public Class DialogPvntKyoken
 
             Try
                 ' SQL生成，実行
+                AddIdParameters(cmd, up_list, new_list)
                 cmd.CommandText = _creat_del_sql(up_list)
                 ' An empty statement is skipped, because ExecuteNonQuery rejects empty
                 ' CommandText.

@@ -506,6 +506,7 @@ Partial Public Class DialogPvntVaccine
             cmd.Transaction = cnn.BeginTransaction
             Try
                 ' A builder returns an empty string when there is nothing to run.
+                AddIdParameters(cmd, deleteIdList, updateIdList)
                 cmd.CommandText = BuildDeleteSQL(deleteIdList) : If cmd.CommandText <> "" Then cmd.ExecuteNonQuery()
                 cmd.CommandText = BuildUpdateSQL(updateIdList) : If cmd.CommandText <> "" Then cmd.ExecuteNonQuery()
                 ' Only rows matched by FILTER_NEW_VACCINE are inserted; IDs that came from the

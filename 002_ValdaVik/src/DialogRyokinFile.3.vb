@@ -536,7 +536,7 @@ Partial Public Class DialogRyokinFile
 
         End If
 
-        Return W(rows, colName)
+        Return subCheckDuplicateData(rows, colName)
 
     End Function
 

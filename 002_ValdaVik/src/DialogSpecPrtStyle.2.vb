@@ -7,8 +7,8 @@ Imports W
 Partial Public Class DialogSpecPrtStyle
     Inherits System.Windows.Forms.Form
 
-    Dim acg As DataTable
-    Dim ach As DataTable
+    Dim acg As New DataTable
+    Dim ach As New DataTable
 
     ''' <summary>
     ''' Loads the print settings and the print-position offsets, then shows them. Any error from the

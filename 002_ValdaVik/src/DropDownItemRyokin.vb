@@ -51,7 +51,7 @@ Public Class DropDownItemRyokin
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        For i = 0 To categories_name.Count - 1
+        For i As Integer = 0 To categories_name.Count - 1
             If categories_name.Item(i) <> "" Then total_height += 20
 
         Next
@@ -90,7 +90,7 @@ Public Class DropDownItemRyokin
 
         ' The loop counts codes but reads names by the same index, so both arrays must pair one
         ' code with one name.
-        For i = 0 To categories_no.Count - 1
+        For i As Integer = 0 To categories_no.Count - 1
             If categories_name.Item(i) <> "" Then
                 Dim lbl As New Label()
                 lbl.Width = fix_width - 1

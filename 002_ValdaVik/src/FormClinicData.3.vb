@@ -26,11 +26,6 @@ Partial Public Class FormClinicData
 #End Region
 
 #Region "Printwindow関数(自画面印刷用)"
-    Private Declare Function PrintWindow Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal hdcBlt As IntPtr, ByVal nFlags As Integer) As Boolean
-
-    Private Declare Function BitBlt Lib "gdi32.dll" (
-        ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer,
-        ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
 #End Region
 
 #Region "データの取得"
@@ -39,7 +34,7 @@ Partial Public Class FormClinicData
     ''' </summary>
     ''' <returns>入力した全てのデータ</returns>
     ''' <remarks></remarks>
-    Private Function getClinicData() As String
+    Private Function getClinicDataQuery() As String
 
         Dim sb As New StringBuilder
 
@@ -159,7 +154,7 @@ Partial Public Class FormClinicData
 
         ' DB_END closes the statement. This method only builds the text and does not run it.
         sb.Append(My.Resources.DB_END)
-        getClinicData = sb.ToString
+        getClinicDataQuery = sb.ToString
 
     End Function
 

@@ -238,7 +238,7 @@ Public Class FormDmLabel
 
         ' Margins are in millimetres. Only the 10-label sheet gets 18.5 mm side margins, and both
         ' sizes start 6 mm from the top.
-        Dim QRCodePosition As New FormPrint.ao
+        Dim QRCodePosition As New FormPrint.MarginSetting
         Select Case param
             Case TacksealType.TackSeal10
                 QRCodePosition.Left_mm = 18.5

@@ -57,6 +57,13 @@ Partial Public Class FormDmPostCard
     ''' events into Handles methods.
     ''' </summary>
     Public Sub New()
+        ' The tables, reports and lists of the other pieces are these same objects.
+        getDataTable = m_table1
+        getDataTableP = m_table2
+        dmDataTable = m_table3
+        _vsrLayout = m_report1
+        _vsrPreview = m_report2
+        metafiles = m_metafiles
         InitializeComponent()
     End Sub
 

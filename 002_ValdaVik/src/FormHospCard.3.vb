@@ -89,7 +89,7 @@ Partial Public Class FormHospCard
             rbtn_landscape_front.Checked = True
         End If
 
-        cbx_cust_no.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_1)) 'お客様番号の位置
+        cbx_cust_no.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_1)) 'お客様番号の位置
 
         ' NumericUpDown.Value throws ArgumentOutOfRangeException when the stored value is outside
         ' the control's Minimum and Maximum. The same applies to each SelectedIndex outside the
@@ -99,8 +99,8 @@ Partial Public Class FormHospCard
         ud_cust_no_y.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_1_Y)) 'お客様番号のY座標
         pnl_color_cust_no.BackColor = GetColor(dr(WordConstHospCard.ITEM_DESIGN_POS_1_COLOR)) 'お客様番号の色
 
-        cbx_karte_no.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_2)) 'カルテ番号の位置
-        cbx_cust_name.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_3)) 'お客様名の位置
+        cbx_karte_no.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_2)) 'カルテ番号の位置
+        cbx_cust_name.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_3)) 'お客様名の位置
 
         ud_cust_name_size.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_3_SIZE)) 'お客様名のサイズ
         ud_cust_name_x.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_3_X)) 'お客様名のX座標
@@ -108,26 +108,26 @@ Partial Public Class FormHospCard
         ud_cust_name_width.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_3_WIDTH)) 'お客様名の改行幅
         pnl_color_cust_name.BackColor = GetColor(dr(WordConstHospCard.ITEM_DESIGN_POS_3_COLOR)) 'お客様名の色
 
-        cbx_pet_name.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_4)) 'ペット名の位置
+        cbx_pet_name.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_4)) 'ペット名の位置
         ud_pet_name_size.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_4_SIZE)) 'ペット名のサイズ
         ud_pet_name_x.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_4_X)) 'ペット名のX座標
         ud_pet_name_y.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_4_Y)) 'ペット名のY座標
         ud_pet_name_width.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_4_WIDTH)) 'ペット名の改行幅
         pnl_color_pet_name.BackColor = GetColor(dr(WordConstHospCard.ITEM_DESIGN_POS_4_COLOR)) 'ペット名の色
 
-        cbx_pet_kind.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_5)) 'ペット種類の位置
+        cbx_pet_kind.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_5)) 'ペット種類の位置
         ud_pet_kind_size.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_5_SIZE)) 'ペット種類のサイズ
         ud_pet_kind_x.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_5_X)) 'ペット種類のX座標
         ud_pet_kind_y.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_5_Y)) 'ペット種類のY座標
         ud_pet_kind_width.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_5_WIDTH)) 'ペット種類の改行幅
         pnl_color_pet_kind.BackColor = GetColor(dr(WordConstHospCard.ITEM_DESIGN_POS_5_COLOR)) 'ペット種類の色
 
-        cbx_clinic_logo.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_6)) 'Brinedexロゴの位置
+        cbx_clinic_logo.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_6)) 'Brinedexロゴの位置
         ud_clinic_logo_size.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_6_SIZE)) 'Brinedexロゴのサイズ
         ud_clinic_logo_x.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_6_X)) 'Brinedexロゴの X座標
         ud_clinic_logo_y.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_6_Y)) 'Brinedexロゴの Y座標
 
-        cbx_face.SelectedIndex = CInt(dr(WordConstHospCard.ITEM_DESIGN_POS_7)) 'ラベルの配置
+        cbx_face.Checked = CBool(dr(WordConstHospCard.ITEM_DESIGN_POS_7)) 'ラベルの配置
         ud_face_size.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_7_SIZE)) 'ラベルのサイズ
         ud_face_x.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_7_X)) 'ラベルのX座標
         ud_face_y.Value = CDec(dr(WordConstHospCard.ITEM_DESIGN_POS_7_Y)) 'ラベルのY座標
@@ -205,37 +205,37 @@ Partial Public Class FormHospCard
         ' These handlers are attached only after ReadDefault has set the control values, so those
         ' assignments do not reach font_prv_w. Each call adds another subscription, so this must
         ' run only once per form.
-        AddHandler cbx_cust_no.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_cust_no.CheckedChanged, AddressOf font_prv_w
         AddHandler ud_cust_no_size.ValueChanged, AddressOf font_prv_w
         AddHandler ud_cust_no_x.ValueChanged, AddressOf font_prv_w
         AddHandler ud_cust_no_y.ValueChanged, AddressOf font_prv_w
 
-        AddHandler cbx_karte_no.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_karte_no.CheckedChanged, AddressOf font_prv_w
 
-        AddHandler cbx_cust_name.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_cust_name.CheckedChanged, AddressOf font_prv_w
         AddHandler ud_cust_name_size.ValueChanged, AddressOf font_prv_w
         AddHandler ud_cust_name_x.ValueChanged, AddressOf font_prv_w
         AddHandler ud_cust_name_y.ValueChanged, AddressOf font_prv_w
         AddHandler ud_cust_name_width.ValueChanged, AddressOf font_prv_w
 
-        AddHandler cbx_pet_name.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_pet_name.CheckedChanged, AddressOf font_prv_w
         AddHandler ud_pet_name_size.ValueChanged, AddressOf font_prv_w
         AddHandler ud_pet_name_x.ValueChanged, AddressOf font_prv_w
         AddHandler ud_pet_name_y.ValueChanged, AddressOf font_prv_w
         AddHandler ud_pet_name_width.ValueChanged, AddressOf font_prv_w
 
-        AddHandler cbx_pet_kind.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_pet_kind.CheckedChanged, AddressOf font_prv_w
         AddHandler ud_pet_kind_size.ValueChanged, AddressOf font_prv_w
         AddHandler ud_pet_kind_x.ValueChanged, AddressOf font_prv_w
         AddHandler ud_pet_kind_y.ValueChanged, AddressOf font_prv_w
         AddHandler ud_pet_kind_width.ValueChanged, AddressOf font_prv_w
 
-        AddHandler cbx_clinic_logo.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_clinic_logo.CheckedChanged, AddressOf font_prv_w
         AddHandler ud_clinic_logo_size.ValueChanged, AddressOf font_prv_w
         AddHandler ud_clinic_logo_x.ValueChanged, AddressOf font_prv_w
         AddHandler ud_clinic_logo_y.ValueChanged, AddressOf font_prv_w
 
-        AddHandler cbx_face.SelectedIndexChanged, AddressOf font_prv_w
+        AddHandler cbx_face.CheckedChanged, AddressOf font_prv_w
         AddHandler ud_face_size.ValueChanged, AddressOf font_prv_w
         AddHandler ud_face_x.ValueChanged, AddressOf font_prv_w
         AddHandler ud_face_y.ValueChanged, AddressOf font_prv_w

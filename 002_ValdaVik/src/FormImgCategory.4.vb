@@ -122,7 +122,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッドに選択された小分類のその他情報を表示する
     Private Sub set_other_grp(ByVal grp_small_id As Integer)
-        Me.W(c1fg_other_grp)
+        init_list(c1fg_other_grp)
         c1fg_other_grp.BeginUpdate()
         ' Rows are sorted by the same column that is read back as _grp_no, so the grid shows them
         ' in group-number order.

@@ -181,7 +181,7 @@ Partial Public Class FormKensaItems
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
-                sqlCommand.CommandText = W(selectedCodes)
+                sqlCommand.CommandText = axe(selectedCodes)
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If

@@ -46,7 +46,7 @@ Partial Public Class FormPrint
     ''' <summary>
     ''' タックシール印刷時に指定するパラメーターを保持
     ''' </summary>
-    Private _tackparam As ao = New ao()
+    Private _tackparam As MarginSetting = New MarginSetting()
 
     ''' <summary>
     ''' 印刷が成功していればtrue.
@@ -95,7 +95,7 @@ Partial Public Class FormPrint
     ''' <summary>
     ''' タックシール印刷の設定を行うコントロールパネル
     ''' </summary>
-    Friend Sub New(sheettype As String, c1report As C1Report, printparam As ao)
+    Friend Sub New(sheettype As String, c1report As C1Report, printparam As MarginSetting)
         Call InitializeComponent()
         m_sheettype = sheettype
         ' The tack-seal variant has no calling dialog, so the form centres on its parent and Shown

@@ -359,6 +359,7 @@ Public Class FormPvntNomi
 
                 ' Deletes run first, then updates for existing keys, then the row statements. All
                 ' share one transaction.
+                Call AddKeyParameters(cmd, deletedKeys, existingKeys)
                 cmd.CommandText = MakeSqlForDeletedKeys(deletedKeys)
                 If cmd.CommandText <> "" Then
                     Call cmd.ExecuteNonQuery()

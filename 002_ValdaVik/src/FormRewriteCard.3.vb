@@ -251,7 +251,7 @@ Partial Public Class FormRewriteCard
             Dim lineSkipStr As String = GetRewritePrintStr()
             ' Prepends one LineSkip per position step. Index 0 adds none and index 2 adds two,
             ' pushing the text down the card.
-            For i = 1 To cbbx_absv31_prtpos.SelectedIndex + 1 - 1
+            For i As Integer = 1 To cbbx_absv31_prtpos.SelectedIndex + 1 - 1
                 lineSkipStr = MakeString(LineSkip, lineSkipStr)
             Next
 
@@ -428,7 +428,7 @@ Partial Public Class FormRewriteCard
         ' The layout string must split on h_spc into at least 13 parts. Parts beyond 13 are
         ' ignored.
         Dim splitStr() As String = Split(lbl_pntype_sample, h_spc, -1, CompareMethod.Binary)
-        For i = 0 To 12
+        For i As Integer = 0 To 12
             Select Case i
                 Case 0
                     Me.lbl_co_line1.Text = splitStr(i)
@@ -614,7 +614,7 @@ Partial Public Class FormRewriteCard
         Dim PrintTargetValuePortNo As Integer = GetTargetRewriterType()
         ' Count is read once before the loop. Each RemoveItem drops the last row until the old
         ' rows are gone.
-        For i = 0 To Me.c1fg_co.Rows.Count - 1
+        For i As Integer = 0 To Me.c1fg_co.Rows.Count - 1
             Me.c1fg_co.RemoveItem()
         Next
         For Each dr As DataRow In dtCo.Rows
@@ -635,7 +635,7 @@ Partial Public Class FormRewriteCard
         Dim lineWordConut = linestr * 2
         Dim lineSplataArr() As String = GetVaewStringArray(printStr, lineWordConut).ToArray()
         Dim margineMax As Integer = GetLineAmount()
-        For i = 0 To lineSplataArr.Length - 1
+        For i As Integer = 0 To lineSplataArr.Length - 1
             ' Output is cut to GetLineAmount lines and joined with h_spc.
             If i > margineMax - 1 Then
                 Exit For

@@ -8,8 +8,6 @@ Partial Public Class FormRyokin
     Inherits System.Windows.Forms.Form
 
 #Region "変数"
-    ''' <summary> 料金項目マスタDB格納用 </summary>
-    Dim DtCategory As DataTable
     ''' <summary> スペック項目マスタDB格納用 </summary>
     Dim DtSpec As DataTable
     ''' <summary> カテゴリ修正フラグ </summary>

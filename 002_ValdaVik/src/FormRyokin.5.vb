@@ -2,9 +2,6 @@ Partial Public Class FormRyokin
     Inherits System.Windows.Forms.Form
 
     Private Shared ReadOnly C_STYLE_RYOKIN_INVISIBLE As String
-    Private dt_ryokin_category As DataTable
-    Private dt_ryokin As DataTable
-    Private flg_change_state As Boolean
 #Region "Handles - C1FlexGrid"
 
     Private Sub c1fg_ryokin_OwnerDrawCell(sender As Object, ByVal e As C1.Win.C1FlexGrid.OwnerDrawCellEventArgs) Handles c1fg_ryokin.OwnerDrawCell

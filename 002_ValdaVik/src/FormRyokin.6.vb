@@ -8,14 +8,8 @@ Imports C1.Win.C1SuperTooltip
 Partial Public Class FormRyokin
     Inherits System.Windows.Forms.Form
 
-    '★旅館マスタ
-    Dim dt_materials As DataTable
 
-    '★旅館カテゴリマスタ
-    Dim dt_category As DataTable
 
-    'データが変更されたか
-    Dim is_changed As Boolean
 
 #Region "Designerで追加された既存メソッドなど"
 

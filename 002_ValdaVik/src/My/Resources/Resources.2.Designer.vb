@@ -124,5 +124,1703 @@ Namespace My.Resources
                 Return ResourceManager.GetString("TaxTypeFre", resourceCulture)
             End Get
         End Property
+
+        Friend ReadOnly Property SelAll() As String
+            Get
+                Return ResourceManager.GetString("SelAll", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SqlEnd() As String
+            Get
+                Return ResourceManager.GetString("SqlEnd", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Update() As String
+            Get
+                Return ResourceManager.GetString("Update", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SetKBNCOD() As String
+            Get
+                Return ResourceManager.GetString("SetKBNCOD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DbKBNCOD() As String
+            Get
+                Return ResourceManager.GetString("DbKBNCOD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DirCoption() As String
+            Get
+                Return ResourceManager.GetString("DirCoption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property KeyMan() As String
+            Get
+                Return ResourceManager.GetString("KeyMan", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CdOption() As String
+            Get
+                Return ResourceManager.GetString("CdOption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DbUseStart() As String
+            Get
+                Return ResourceManager.GetString("DbUseStart", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DbNoUse() As String
+            Get
+                Return ResourceManager.GetString("DbNoUse", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ConfTitle() As String
+            Get
+                Return ResourceManager.GetString("ConfTitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property rewrite_use_msg() As String
+            Get
+                Return ResourceManager.GetString("rewrite_use_msg", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property rewrite_not_use_msg() As String
+            Get
+                Return ResourceManager.GetString("rewrite_not_use_msg", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SpecEtcPointNotUse() As String
+            Get
+                Return ResourceManager.GetString("SpecEtcPointNotUse", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SpecEtcPointNotUse3() As String
+            Get
+                Return ResourceManager.GetString("SpecEtcPointNotUse3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SpecEtcPointSet() As String
+            Get
+                Return ResourceManager.GetString("SpecEtcPointSet", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FontSummary_09() As String
+            Get
+                Return ResourceManager.GetString("FontSummary_09", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FontSummary_11() As String
+            Get
+                Return ResourceManager.GetString("FontSummary_11", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DBNAME() As String
+            Get
+                Return ResourceManager.GetString("DBNAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SelectCommonESQL1() As String
+            Get
+                Return ResourceManager.GetString("SQL_SelectCommonESQL1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_DeleteCommon() As String
+            Get
+                Return ResourceManager.GetString("SQL_DeleteCommon", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_DeleteCommon2() As String
+            Get
+                Return ResourceManager.GetString("SQL_DeleteCommon2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_Insert() As String
+            Get
+                Return ResourceManager.GetString("SQL_Insert", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_COM_Open_Occr() As String
+            Get
+                Return ResourceManager.GetString("SQL_COM_Open_Occr", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_COM_Open_Occr2() As String
+            Get
+                Return ResourceManager.GetString("SQL_COM_Open_Occr2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_COM_Open_Occr3() As String
+            Get
+                Return ResourceManager.GetString("SQL_COM_Open_Occr3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_Value() As String
+            Get
+                Return ResourceManager.GetString("SQL_Value", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_COM_Close_Occr() As String
+            Get
+                Return ResourceManager.GetString("SQL_COM_Close_Occr", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_Equal() As String
+            Get
+                Return ResourceManager.GetString("Common_Equal", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSG_Upd_Quest() As String
+            Get
+                Return ResourceManager.GetString("MSG_Upd_Quest", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSG_Can_Quest() As String
+            Get
+                Return ResourceManager.GetString("MSG_Can_Quest", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSG_QuestionTitle() As String
+            Get
+                Return ResourceManager.GetString("MSG_QuestionTitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSG_WarningTitle() As String
+            Get
+                Return ResourceManager.GetString("MSG_WarningTitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSG_NoneSelectEdit() As String
+            Get
+                Return ResourceManager.GetString("MSG_NoneSelectEdit", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_InsertSuccess() As String
+            Get
+                Return ResourceManager.GetString("Common_InsertSuccess", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_UpdateSuccess() As String
+            Get
+                Return ResourceManager.GetString("Common_UpdateSuccess", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_DeleteMessage() As String
+            Get
+                Return ResourceManager.GetString("Common_DeleteMessage", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DIAG_Del_Quest1() As String
+            Get
+                Return ResourceManager.GetString("DIAG_Del_Quest1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DIAG_Del_Quest2() As String
+            Get
+                Return ResourceManager.GetString("DIAG_Del_Quest2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DIAG_Err_Mst_DB_Last_Can_Not_Delete() As String
+            Get
+                Return ResourceManager.GetString("DIAG_Err_Mst_DB_Last_Can_Not_Delete", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Resource1_ms_s_10() As String
+            Get
+                Return ResourceManager.GetString("Resource1_ms_s_10", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Resource1_MS_Gothic() As String
+            Get
+                Return ResourceManager.GetString("Resource1_MS_Gothic", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Resource1_BackColor_base_window() As String
+            Get
+                Return ResourceManager.GetString("Resource1_BackColor_base_window", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Resource1_BackColor_base_panel() As String
+            Get
+                Return ResourceManager.GetString("Resource1_BackColor_base_panel", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Resource1_CalendarToDefaultBack() As String
+            Get
+                Return ResourceManager.GetString("Resource1_CalendarToDefaultBack", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PublicConst_FontNameDefault() As String
+            Get
+                Return ResourceManager.GetString("PublicConst_FontNameDefault", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PublicConst_FontNameText() As String
+            Get
+                Return ResourceManager.GetString("PublicConst_FontNameText", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PublicConst_ComponentName_BtnOK() As String
+            Get
+                Return ResourceManager.GetString("PublicConst_ComponentName_BtnOK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PublicConst_ComponentName_BtnCancel() As String
+            Get
+                Return ResourceManager.GetString("PublicConst_ComponentName_BtnCancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PublicConst_Text_BtnOK() As String
+            Get
+                Return ResourceManager.GetString("PublicConst_Text_BtnOK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PublicConst_Text_BtnCancel() As String
+            Get
+                Return ResourceManager.GetString("PublicConst_Text_BtnCancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CreditCard_ComponentName_LbNm_Creditcard() As String
+            Get
+                Return ResourceManager.GetString("CreditCard_ComponentName_LbNm_Creditcard", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CreditCard_ComponentText_LbNm_Creditcard() As String
+            Get
+                Return ResourceManager.GetString("CreditCard_ComponentText_LbNm_Creditcard", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CreditCard_ComponentName_NM_Creditcard() As String
+            Get
+                Return ResourceManager.GetString("CreditCard_ComponentName_NM_Creditcard", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CreditCard_WindowText_Creditcard() As String
+            Get
+                Return ResourceManager.GetString("CreditCard_WindowText_Creditcard", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SpecEtcCreditCardAddEdit_FormHeader_CreditCardAddEdit() As String
+            Get
+                Return ResourceManager.GetString("SpecEtcCreditCardAddEdit_FormHeader_CreditCardAddEdit", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FormFont() As String
+            Get
+                Return ResourceManager.GetString("FormFont", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Button_OK() As String
+            Get
+                Return ResourceManager.GetString("Button_OK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Button_Cancel() As String
+            Get
+                Return ResourceManager.GetString("Button_Cancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FormNumberDisplayText() As String
+            Get
+                Return ResourceManager.GetString("FormNumberDisplayText", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_use_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_use_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_not_use() As String
+            Get
+                Return ResourceManager.GetString("nd_not_use", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_use() As String
+            Get
+                Return ResourceManager.GetString("nd_use", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_warn2() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_warn2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_1() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_2() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_3() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_4() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_4", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_5() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_5", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_6() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_6", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_7() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_7", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_unit() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_unit", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_disp_time_label() As String
+            Get
+                Return ResourceManager.GetString("nd_disp_time_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_history_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_1() As String
+            Get
+                Return ResourceManager.GetString("nd_history_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_2() As String
+            Get
+                Return ResourceManager.GetString("nd_history_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_3() As String
+            Get
+                Return ResourceManager.GetString("nd_history_3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_4() As String
+            Get
+                Return ResourceManager.GetString("nd_history_4", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_5() As String
+            Get
+                Return ResourceManager.GetString("nd_history_5", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_6() As String
+            Get
+                Return ResourceManager.GetString("nd_history_6", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_7() As String
+            Get
+                Return ResourceManager.GetString("nd_history_7", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_8() As String
+            Get
+                Return ResourceManager.GetString("nd_history_8", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_9() As String
+            Get
+                Return ResourceManager.GetString("nd_history_9", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_history_10() As String
+            Get
+                Return ResourceManager.GetString("nd_history_10", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_friend_db_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_friend_db_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_friend_db_button() As String
+            Get
+                Return ResourceManager.GetString("nd_friend_db_button", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_friend_db_label() As String
+            Get
+                Return ResourceManager.GetString("nd_friend_db_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_label() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_1() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_2() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_3() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_4() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_4", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_note() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_note", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_loadmem() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_loadmem", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_wait_1() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_wait_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_wait_2() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_wait_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_wait_3() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_wait_3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_wait_label() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_wait_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_rts() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_rts", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_wait_warn() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_wait_warn", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_port_button() As String
+            Get
+                Return ResourceManager.GetString("nd_port_button", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_port_no() As String
+            Get
+                Return ResourceManager.GetString("nd_port_no", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_port_label() As String
+            Get
+                Return ResourceManager.GetString("nd_port_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_no_label() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_no_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_name_1() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_name_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_name_2() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_name_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_name_3() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_name_3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_name_4() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_name_4", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_name_5() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_name_5", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_name_6() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_name_6", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_warn1() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_warn1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_use_second_adapter() As String
+            Get
+                Return ResourceManager.GetString("nd_use_second_adapter", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_aloha_note() As String
+            Get
+                Return ResourceManager.GetString("nd_aloha_note", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_port_warn() As String
+            Get
+                Return ResourceManager.GetString("nd_port_warn", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_analog_port_count_1() As String
+            Get
+                Return ResourceManager.GetString("nd_analog_port_count_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_analog_port_count_2() As String
+            Get
+                Return ResourceManager.GetString("nd_analog_port_count_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_analog_port_count_label() As String
+            Get
+                Return ResourceManager.GetString("nd_analog_port_count_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_devmgmt() As String
+            Get
+                Return ResourceManager.GetString("nd_devmgmt", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_setting_note() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_setting_note", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_ud_utility() As String
+            Get
+                Return ResourceManager.GetString("nd_ud_utility", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_setting_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_setting_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_setting_label() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_setting_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_adapter_setting_title() As String
+            Get
+                Return ResourceManager.GetString("nd_adapter_setting_title", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_caption() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_subtitle() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_subtitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_port_no_default() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_port_no_default", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_port_range() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_port_range", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_port_no() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_port_no", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_not_send() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_not_send", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_send() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_send", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_description() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_description", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property nd_udp_send_label() As String
+            Get
+                Return ResourceManager.GetString("nd_udp_send_label", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQLShopProperty() As String
+            Get
+                Return ResourceManager.GetString("SQLShopProperty", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQLMstBackup() As String
+            Get
+                Return ResourceManager.GetString("SQLMstBackup", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQLMstSystem() As String
+            Get
+                Return ResourceManager.GetString("SQLMstSystem", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQLMstItemNames() As String
+            Get
+                Return ResourceManager.GetString("SQLMstItemNames", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQLInsertMstItem() As String
+            Get
+                Return ResourceManager.GetString("SQLInsertMstItem", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_WR_CARD() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_WR_CARD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_PRINT_CARD_R() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_PRINT_CARD_R", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_SEL_CARD_MESSAGE1() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_SEL_CARD_MESSAGE1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ST_WAR_TEST_PRINT() As String
+            Get
+                Return ResourceManager.GetString("ST_WAR_TEST_PRINT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ST_WAR_ERASE() As String
+            Get
+                Return ResourceManager.GetString("ST_WAR_ERASE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PMSG081_ERASE() As String
+            Get
+                Return ResourceManager.GetString("PMSG081_ERASE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PMSG081_CARDSET() As String
+            Get
+                Return ResourceManager.GetString("PMSG081_CARDSET", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PMSG082_PRINT_R() As String
+            Get
+                Return ResourceManager.GetString("PMSG082_PRINT_R", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PMSG083_WR() As String
+            Get
+                Return ResourceManager.GetString("PMSG083_WR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PMSG084_CARDSET_END() As String
+            Get
+                Return ResourceManager.GetString("PMSG084_CARDSET_END", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG999_DEVICE_GENERAL_ERROR() As String
+            Get
+                Return ResourceManager.GetString("DMSG999_DEVICE_GENERAL_ERROR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CREDIT_TRACK_INFO() As String
+            Get
+                Return ResourceManager.GetString("CREDIT_TRACK_INFO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG105_CARDOUT() As String
+            Get
+                Return ResourceManager.GetString("DMSG105_CARDOUT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG015_CARDREAD() As String
+            Get
+                Return ResourceManager.GetString("DMSG015_CARDREAD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property STR_PRINT_HEADER() As String
+            Get
+                Return ResourceManager.GetString("STR_PRINT_HEADER", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TEST_PRINT() As String
+            Get
+                Return ResourceManager.GetString("TEST_PRINT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FMT_PRT_DRIVER_HI() As String
+            Get
+                Return ResourceManager.GetString("FMT_PRT_DRIVER_HI", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MAG_WRITE_CHARCODE() As String
+            Get
+                Return ResourceManager.GetString("MAG_WRITE_CHARCODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG080_PRINT_ERROR() As String
+            Get
+                Return ResourceManager.GetString("DMSG080_PRINT_ERROR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG081_PRINT_ERROR_CHANGE() As String
+            Get
+                Return ResourceManager.GetString("DMSG081_PRINT_ERROR_CHANGE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG082_PRINT_ERROR_RSP1() As String
+            Get
+                Return ResourceManager.GetString("DMSG082_PRINT_ERROR_RSP1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG083_PRINT_ERROR_RSP2() As String
+            Get
+                Return ResourceManager.GetString("DMSG083_PRINT_ERROR_RSP2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG082_PRINT_NEWLINE() As String
+            Get
+                Return ResourceManager.GetString("DMSG082_PRINT_NEWLINE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FMT_PRINTER_MAGBODY_ERROR_REPONSE() As String
+            Get
+                Return ResourceManager.GetString("FMT_PRINTER_MAGBODY_ERROR_REPONSE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG102_CANCEL_OCCURRED() As String
+            Get
+                Return ResourceManager.GetString("DMSG102_CANCEL_OCCURRED", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DMSG131_FINISH_CLEAR() As String
+            Get
+                Return ResourceManager.GetString("DMSG131_FINISH_CLEAR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_PNL_BOTTOM() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_PNL_BOTTOM", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_MSG2() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_MSG2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_BTN_EJECT() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_BTN_EJECT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_BTN_CLOSE() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_BTN_CLOSE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_GRP_MSG1() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_GRP_MSG1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_MSG1() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_MSG1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_BTN_PRINT() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_BTN_PRINT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_BTN_CALCEL() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_BTN_CALCEL", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_GRP_DEBUG() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_GRP_DEBUG", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_TBX_MAG_WRITE() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_TBX_MAG_WRITE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_MAG_READ() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_MAG_READ", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_NOW() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_NOW", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_WRITE() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_WRITE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_NOTES() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_NOTES", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_LBL_DUMMY() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_LBL_DUMMY", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBNAME_DIALOG_CARD_SELECT() As String
+            Get
+                Return ResourceManager.GetString("MBNAME_DIALOG_CARD_SELECT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_BLANK() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_BLANK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_BTN_EJECT() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_BTN_EJECT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_COMMON_FONT_NAME() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_COMMON_FONT_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_BTN_CLOSE() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_BTN_CLOSE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_GRP_MSG1() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_GRP_MSG1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_LBL_MSG1() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_LBL_MSG1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_GRP_BTN_PRINT() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_GRP_BTN_PRINT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_GRP_BTN_ERASE() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_GRP_BTN_ERASE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_COMMON_HYPHEN() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_COMMON_HYPHEN", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_LBL_NOW() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_LBL_NOW", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_LBL_WRITE() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_LBL_WRITE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_LBL_NOTES() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_LBL_NOTES", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_FORM_FONT_NAME() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_FORM_FONT_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MBTEXT_DIALOG_REWRITE_TEST_PRINT() As String
+            Get
+                Return ResourceManager.GetString("MBTEXT_DIALOG_REWRITE_TEST_PRINT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_QUOTE() As String
+            Get
+                Return ResourceManager.GetString("SQL_QUOTE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_QUOTE_ESC() As String
+            Get
+                Return ResourceManager.GetString("SQL_QUOTE_ESC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SqlSelectAll() As String
+            Get
+                Return ResourceManager.GetString("SqlSelectAll", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SqlUpdateDeadLost() As String
+            Get
+                Return ResourceManager.GetString("SqlUpdateDeadLost", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FcsName() As String
+            Get
+                Return ResourceManager.GetString("FcsName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FcsDatous() As String
+            Get
+                Return ResourceManager.GetString("FcsDatous", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FcsCount() As String
+            Get
+                Return ResourceManager.GetString("FcsCount", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MessegeKakunin() As String
+            Get
+                Return ResourceManager.GetString("MessegeKakunin", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MessageUpdate1() As String
+            Get
+                Return ResourceManager.GetString("MessageUpdate1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MsgBoxOK() As String
+            Get
+                Return ResourceManager.GetString("MsgBoxOK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property STR_CONF_STATUS_COMPLETE() As String
+            Get
+                Return ResourceManager.GetString("STR_CONF_STATUS_COMPLETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property STR_CONF_OPTION_COMPLETE() As String
+            Get
+                Return ResourceManager.GetString("STR_CONF_OPTION_COMPLETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property STR_CONF_ERA_COMPLETE() As String
+            Get
+                Return ResourceManager.GetString("STR_CONF_ERA_COMPLETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property RegRoot() As String
+            Get
+                Return ResourceManager.GetString("RegRoot", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SeparatorFixed() As String
+            Get
+                Return ResourceManager.GetString("SeparatorFixed", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property RegKey_X() As String
+            Get
+                Return ResourceManager.GetString("RegKey_X", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property RegKey_Y() As String
+            Get
+                Return ResourceManager.GetString("RegKey_Y", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property RegKey_WIDTH() As String
+            Get
+                Return ResourceManager.GetString("RegKey_WIDTH", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property RegKey_HEIGHT() As String
+            Get
+                Return ResourceManager.GetString("RegKey_HEIGHT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_Add() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_Add", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_Edit() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_Edit", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetDialog_Btn_Add() As String
+            Get
+                Return ResourceManager.GetString("PetDialog_Btn_Add", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetDialog_Btn_Edit() As String
+            Get
+                Return ResourceManager.GetString("PetDialog_Btn_Edit", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_Attr_ID() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_Attr_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_Attr_KindID() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_Attr_KindID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_Attr_ColorName() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_Attr_ColorName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_Attr_Disp() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_Attr_Disp", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_FullTextSearchColumn() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_FullTextSearchColumn", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PetHairColorMST_KindIDFilter() As String
+            Get
+                Return ResourceManager.GetString("PetHairColorMST_KindIDFilter", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SLASH1() As String
+            Get
+                Return ResourceManager.GetString("SLASH1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property JPG() As String
+            Get
+                Return ResourceManager.GetString("JPG", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property JPEG() As String
+            Get
+                Return ResourceManager.GetString("JPEG", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property BMP() As String
+            Get
+                Return ResourceManager.GetString("BMP", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property GIF() As String
+            Get
+                Return ResourceManager.GetString("GIF", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PNG() As String
+            Get
+                Return ResourceManager.GetString("PNG", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TIFF() As String
+            Get
+                Return ResourceManager.GetString("TIFF", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSG_LOGO_DATA_TYPE_RULES() As String
+            Get
+                Return ResourceManager.GetString("MSG_LOGO_DATA_TYPE_RULES", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property CAPTURE_FILE() As String
+            Get
+                Return ResourceManager.GetString("CAPTURE_FILE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property POSTCODE_SEPARATOR() As String
+            Get
+                Return ResourceManager.GetString("POSTCODE_SEPARATOR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Value_Flg_On() As String
+            Get
+                Return ResourceManager.GetString("Value_Flg_On", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Value_Flg_Off() As String
+            Get
+                Return ResourceManager.GetString("Value_Flg_Off", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property WIDTH() As String
+            Get
+                Return ResourceManager.GetString("WIDTH", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property HEIGHT() As String
+            Get
+                Return ResourceManager.GetString("HEIGHT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property LOGO() As String
+            Get
+                Return ResourceManager.GetString("LOGO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property LOGO_IMG() As String
+            Get
+                Return ResourceManager.GetString("LOGO_IMG", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_TYPE_MST_Clinic() As String
+            Get
+                Return ResourceManager.GetString("Getdata_TYPE_MST_Clinic", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_delete() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_delete", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_delete_End() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_delete_End", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Name() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Director() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Director", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_JobTitle() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_JobTitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Nickname() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Nickname", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_PostalCode() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_PostalCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Address() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Address", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_TelNo() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_TelNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_FaxNo() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_FaxNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_BankName() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_BankName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_AccountNo() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_AccountNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_AccountName() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_AccountName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_ContactInfo() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_ContactInfo", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Teikei() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Teikei", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Type_Img() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Type_Img", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Title_Size() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Title_Size", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Title_Bold() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Title_Bold", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Subtitle_Flg() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Subtitle_Flg", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Subtitle() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Subtitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Width() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Width", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Height() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Height", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Width_Init() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Width_Init", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Height_Init() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Height_Init", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Img_Init() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Img_Init", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Img_Type() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Img_Type", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_Logo_Img() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_Logo_Img", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_User_Img() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_User_Img", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_User_Logo_Img() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_User_Logo_Img", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Getdata_MST_Clinic_User_Img_Rs() As String
+            Get
+                Return ResourceManager.GetString("Getdata_MST_Clinic_User_Img_Rs", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DB_END() As String
+            Get
+                Return ResourceManager.GetString("DB_END", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property InfoMessage227() As String
+            Get
+                Return ResourceManager.GetString("InfoMessage227", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property InfoMessage228() As String
+            Get
+                Return ResourceManager.GetString("InfoMessage228", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property InfoMessage1143() As String
+            Get
+                Return ResourceManager.GetString("InfoMessage1143", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property InfoMessage1144() As String
+            Get
+                Return ResourceManager.GetString("InfoMessage1144", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FileNotFoundMessage7() As String
+            Get
+                Return ResourceManager.GetString("FileNotFoundMessage7", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FoundedErrorMessage2() As String
+            Get
+                Return ResourceManager.GetString("FoundedErrorMessage2", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Err704Message() As String
+            Get
+                Return ResourceManager.GetString("Err704Message", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property clr_frm() As Global.System.Drawing.Color
+            Get
+                Return CType(ResourceManager.GetObject("clr_frm", resourceCulture), Global.System.Drawing.Color)
+            End Get
+        End Property
+
+        Friend ReadOnly Property clr_warn() As Global.System.Drawing.Color
+            Get
+                Return CType(ResourceManager.GetObject("clr_warn", resourceCulture), Global.System.Drawing.Color)
+            End Get
+        End Property
+
+        Friend ReadOnly Property clr_note() As Global.System.Drawing.Color
+            Get
+                Return CType(ResourceManager.GetObject("clr_note", resourceCulture), Global.System.Drawing.Color)
+            End Get
+        End Property
+
+        Friend ReadOnly Property clr_port_no() As Global.System.Drawing.Color
+            Get
+                Return CType(ResourceManager.GetObject("clr_port_no", resourceCulture), Global.System.Drawing.Color)
+            End Get
+        End Property
     End Module
 End Namespace

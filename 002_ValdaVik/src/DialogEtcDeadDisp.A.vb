@@ -1,0 +1,22 @@
+' DialogEtcDeadDisp: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+Partial Class DialogEtcDeadDisp
+
+
+    Private NotInheritable Class CommonFunc
+        Inherits Global.W.W
+    End Class
+
+    Private NotInheritable Class DbCommon
+        Friend Shared ReadOnly Property ConnectionString() As String
+            Get
+                Return Global.W.ad.W
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_DEAD_LOST() As String
+            Get
+                Return Global.W.ad.MST_DEAD_LOST
+            End Get
+        End Property
+    End Class
+
+End Class

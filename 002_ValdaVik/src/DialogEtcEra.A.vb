@@ -1,0 +1,18 @@
+' DialogEtcEra: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+Partial Class DialogEtcEra
+
+
+    Private NotInheritable Class ModConst
+        Friend Shared ReadOnly Property CONNECTION_STRING() As String
+            Get
+                Return Global.W.ad.W
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_GENERAL() As String
+            Get
+                Return Global.W.ad.MST_GENERAL
+            End Get
+        End Property
+    End Class
+
+End Class

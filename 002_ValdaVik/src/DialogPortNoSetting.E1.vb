@@ -1,0 +1,9 @@
+Partial Public Class DialogPortNoSetting
+
+    ' cs: グリッドのスタイル名
+    Private NotInheritable Class cs
+        ''' <summary>使用できない行を灰色で描くスタイルの名前</summary>
+        Friend Const DefAppStyle As String = "DefAppStyle"
+    End Class
+
+End Class

@@ -1,0 +1,20 @@
+' DialogSpecEtcLog: message strings (hidden table W.ap) and the settings row key
+
+Partial Class DialogSpecEtcLog
+    Private Shared ReadOnly Property Msg050n As String
+        Get
+            Return Global.W.ap.Msg050n
+        End Get
+    End Property
+    Private Shared ReadOnly Property uMSG0002 As String
+        Get
+            Return Global.W.ap.uMSG0002
+        End Get
+    End Property
+    Private Shared ReadOnly Property pub_spec_code As String
+        Get
+            Return Global.W.ap.pub_spec_code
+        End Get
+    End Property
+End Class
+

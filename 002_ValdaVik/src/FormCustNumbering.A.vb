@@ -1,0 +1,37 @@
+' FormCustNumbering: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+Partial Class FormCustNumbering
+
+
+    Private NotInheritable Class MessageArea
+        Inherits Global.W.W
+    End Class
+
+    Private NotInheritable Class ModConst
+        Friend Shared ReadOnly Property sqlConn() As String
+            Get
+                Return Global.W.ad.W
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_GENERAL() As String
+            Get
+                Return Global.W.ad.MST_GENERAL
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_GENERAL_FIELD_CUST_NO_AUTO() As String
+            Get
+                Return Global.W.ap.MST_GENERAL_FIELD_CUST_NO_AUTO()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_GENERAL_FIELD_HASHI() As String
+            Get
+                Return Global.W.ap.MST_GENERAL_FIELD_HASHI()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property HASHI_NUM() As String
+            Get
+                Return Global.W.ap.HASHI_NUM()
+            End Get
+        End Property
+    End Class
+
+End Class

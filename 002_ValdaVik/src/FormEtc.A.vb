@@ -1,0 +1,24 @@
+' FormEtc: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+Partial Class FormEtc
+
+
+    Private NotInheritable Class PCK7control
+        Friend NotInheritable Class FormConfig
+            Inherits Global.W.W
+            ''' <summary>
+            ''' マスタ更新後の再読込 (ati と同じ)
+            ''' </summary>
+            Friend Shared Sub AddTxGoDgv(ByVal tblname As String)
+                ati(tblname)
+            End Sub
+        End Class
+        Friend NotInheritable Class ScrTxGoDgv
+            Friend Shared ReadOnly Property MST_DEAD_LOST() As String
+                Get
+                    Return Global.W.ad.MST_DEAD_LOST
+                End Get
+            End Property
+        End Class
+    End Class
+
+End Class

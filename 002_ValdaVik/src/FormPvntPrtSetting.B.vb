@@ -1,0 +1,37 @@
+Partial Public Class FormPvntPrtSetting
+
+    ''' <summary>
+    ''' 共通処理 (W.W) の別名
+    ''' </summary>
+    Private NotInheritable Class MainForm
+        Friend Shared Sub EraseNotice()
+            W.W.EraseNotice()
+        End Sub
+        Friend Shared Sub ShowNotice(msg As String, parent As Form)
+            W.W.ShowNotice(msg, parent)
+        End Sub
+        ''' <summary>
+        ''' 保存したマスタの読み込みし直し
+        ''' </summary>
+        Friend Shared Sub buildBunshoXmls(tblname As String)
+            W.W.ati(tblname)
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' 定数 (W.ad) の別名
+    ''' </summary>
+    Private NotInheritable Class bunsho
+        Friend Shared ReadOnly Property MST_PRT_SETTING As String
+            Get
+                Return W.ad.MST_PRT_SETTING
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_PRT_POS As String
+            Get
+                Return W.ad.MST_PRT_POS
+            End Get
+        End Property
+    End Class
+
+End Class

@@ -1,0 +1,149 @@
+' FormVetStaff: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+Partial Class FormVetStaff
+
+    Private NotInheritable Class ripSRC
+        Friend Shared ReadOnly Property vet_sort() As String
+            Get
+                Return Global.W.ap.vet_sort()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property vet_id() As String
+            Get
+                Return Global.W.ap.vet_id()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property vet_name_eng() As String
+            Get
+                Return Global.W.ap.vet_name_eng()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property vet_name_kana() As String
+            Get
+                Return Global.W.ap.vet_name_kana()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property vet_owner_name() As String
+            Get
+                Return Global.W.ap.vet_owner_name()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property sort() As String
+            Get
+                Return Global.W.ap.sort()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property staff_id() As String
+            Get
+                Return Global.W.ap.staff_id()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property staff_name_kana() As String
+            Get
+                Return Global.W.ap.staff_name_kana()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property staff_tel_no() As String
+            Get
+                Return Global.W.ap.staff_tel_no()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property staff_sort() As String
+            Get
+                Return Global.W.ap.staff_sort()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property vet_insert_filter() As String
+            Get
+                Return Global.W.ap.vet_insert_filter()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property staff_insert_filter() As String
+            Get
+                Return Global.W.ap.staff_insert_filter()
+            End Get
+        End Property
+    End Class
+
+    Private NotInheritable Class ripSQL
+        Friend Shared ReadOnly Property ffConf_show_vet_by_attending_on_select_vet() As String
+            Get
+                Return Global.W.ap.ffConf_show_vet_by_attending_on_select_vet()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property fMstGet_adapter() As String
+            Get
+                Return Global.W.ap.fMstGet_adapter()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property fCon_adapter_order_by_sort() As String
+            Get
+                Return Global.W.ap.fCon_adapter_order_by_sort()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property seq() As String
+            Get
+                Return Global.W.ap.seq()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property fCon_adapter_order_by_desc() As String
+            Get
+                Return Global.W.ap.fCon_adapter_order_by_desc()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property sort() As String
+            Get
+                Return Global.W.ap.sort()
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' 一覧から消えた獣医を削除するSQL (IDのリストが空なら空文字)
+    ''' </summary>
+    Private Function delete_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
+        If ids.Count = 0 Then Return ""
+        Return "DELETE FROM " & ad.MST_VET & " WHERE " & ripSRC.vet_id & " IN (" & String.Join(",", ids) & ");"
+    End Function
+
+    ''' <summary>
+    ''' 一覧に残った獣医を今の値で更新するSQL
+    ''' </summary>
+    Private Function insert_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each id As Integer In ids
+            Dim dr As DataRow = dt_vet.Select(ripSRC.vet_id + "=" + CStr(id))(0)
+            sb.Append("UPDATE " + ad.MST_VET + " SET ")
+            sb.Append(ripSRC.vet_name_eng + " = N'" + CStr(dr(ripSRC.vet_name_eng)).Replace("'", "''") + "'")
+            sb.Append("," + ripSRC.vet_name_kana + " = N'" + CStr(dr(ripSRC.vet_name_kana)).Replace("'", "''") + "'")
+            sb.Append("," + ripSRC.vet_owner_name + " = N'" + CStr(dr(ripSRC.vet_owner_name)).Replace("'", "''") + "'")
+            sb.Append("," + ripSRC.vet_sort + " = " + CStr(CInt(dr(ripSRC.vet_sort))))
+            sb.Append(" WHERE " + ripSRC.vet_id + " = " + CStr(id) + "; ")
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>
+    ''' 一覧から消えたスタッフを削除するSQL (IDのリストが空なら空文字)
+    ''' </summary>
+    Private Function staff_delete_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
+        If ids.Count = 0 Then Return ""
+        Return "DELETE FROM " & ad.MST_STAFF & " WHERE " & ripSRC.staff_id & " IN (" & String.Join(",", ids) & ");"
+    End Function
+
+    ''' <summary>
+    ''' 一覧に残ったスタッフを今の値で更新するSQL
+    ''' </summary>
+    Private Function staff_insert_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each id As Integer In ids
+            Dim dr As DataRow = dt_staff.Select(ripSRC.staff_id + "=" + CStr(id))(0)
+            sb.Append("UPDATE " + ad.MST_STAFF + " SET ")
+            sb.Append(ripSRC.staff_name_kana + " = N'" + CStr(dr(ripSRC.staff_name_kana)).Replace("'", "''") + "'")
+            sb.Append("," + ripSRC.staff_tel_no + " = N'" + CStr(dr(ripSRC.staff_tel_no)).Replace("'", "''") + "'")
+            sb.Append("," + ripSRC.sort + " = " + CStr(CInt(dr(ripSRC.sort))))
+            sb.Append(" WHERE " + ripSRC.staff_id + " = " + CStr(id) + "; ")
+        Next
+        Return sb.ToString()
+    End Function
+
+End Class

@@ -1,0 +1,40 @@
+' ConstCommon: captions (hidden table W.ap) and column names of DialogSpecPrtSpecCoAddEdit
+
+Friend NotInheritable Class ConstCommon
+    Friend Shared ReadOnly Property InsertNewRowString As String
+        Get
+            Return Global.W.ap.InsertNewRowString
+        End Get
+    End Property
+    Friend Shared ReadOnly Property EditRowString As String
+        Get
+            Return Global.W.ap.EditRowString
+        End Get
+    End Property
+    Friend Shared ReadOnly Property SaveButton As String
+        Get
+            Return Global.W.ap.SaveButton
+        End Get
+    End Property
+    Friend Shared ReadOnly Property DBSPEC_COrdLst_Title As String
+        Get
+            Return TB_COM.SPEC_CO_NAME
+        End Get
+    End Property
+    Friend Shared ReadOnly Property DBSPEC_COrdLst_Comment As String
+        Get
+            Return TB_COM.BIZR_NO
+        End Get
+    End Property
+    Friend Shared ReadOnly Property DBSPEC_COrdLst_RowPosition As String
+        Get
+            Return TB_COM.DISP_NO
+        End Get
+    End Property
+    Friend Shared ReadOnly Property DBSPEC_COrdLst_SortID As String
+        Get
+            Return TB_COM.NSPECCO_NO
+        End Get
+    End Property
+End Class
+

@@ -1,0 +1,18 @@
+' TableName: 接続文字列とテーブル名 (W.ad) の別名
+Partial Friend NotInheritable Class TableName
+    Friend Shared ReadOnly Property W As String
+        Get
+            Return Global.W.ad.W
+        End Get
+    End Property
+    Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
+        Get
+            Return Global.W.ad.MST_BLOOD_EXAM_ITEM
+        End Get
+    End Property
+    Friend Shared ReadOnly Property TMP_BLOOD_EXAM_ITEM As String
+        Get
+            Return Global.W.ad.TMP_BLOOD_EXAM_ITEM
+        End Get
+    End Property
+End Class

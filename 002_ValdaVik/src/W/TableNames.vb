@@ -1,0 +1,8 @@
+' TableNames: テーブル名 (W.ad) の別名
+Partial Friend NotInheritable Class TableNames
+    Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
+        Get
+            Return Global.W.ad.MST_BLOOD_EXAM_ITEM
+        End Get
+    End Property
+End Class

@@ -1,0 +1,7 @@
+Namespace Global.W
+    Partial Friend Module WNames
+        Public Function bcd() As ad.ProductType
+            Return W.bcd()
+        End Function
+    End Module
+End Namespace
