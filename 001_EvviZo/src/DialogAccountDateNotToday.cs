@@ -1,6 +1,7 @@
 using System;
 using System.Windows.Forms;
 using VBA = Microsoft.VisualBasic;
+using AdjustUtility = w.e;
 
 namespace EvviZo
 {

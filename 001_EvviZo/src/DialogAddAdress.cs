@@ -1,7 +1,6 @@
 using System;
 using System.Linq;
 using VB = Microsoft.VisualBasic.CompilerServices;
-using a.ab.Forms;
 using static w.ac;
 using g;
 using System.Data;
@@ -20,12 +19,12 @@ namespace EvviZo
         private bool ExistsSamePostCode(string selectInput)
         {
             // 登録済みの住所を検索
-            foreach (DataRow r in MDIParentStart.DsJutyu.Tables[ZIP_REGIST_ADDRESS].Rows)
+            foreach (DataRow r in global::a.ab.Forms.MDIParentStart.rjw.Tables[ZIP_REGIST_ADDRESS].Rows)
             {
                 if (selectInput.Equals(r[(string)global::g.kk.azjs()]))
                     return true;
             }
-            DataRow[] drs = MDIParentStart.DsJutyu.Tables[ZIP_ALL].Select((string)global::g.kk.bahf() + selectInput?.Replace("'", "''") + (string)global::g.kk.ydw());
+            DataRow[] drs = global::a.ab.Forms.MDIParentStart.rjw.Tables[ZIP_ALL].Select((string)global::g.kk.bahf() + selectInput?.Replace("'", "''") + (string)global::g.kk.ydw());
             return drs.Length > 0;
         }
         // 閉じる

@@ -335,7 +335,7 @@ namespace EvviZo
 			//
 			btn_exclude.Font = new System.Drawing.Font("HGP明朝E", 15.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
 			btn_exclude.ForeColor = System.Drawing.Color.White;
-			btn_exclude.Image = global::My.Resources.Resources.cross;
+			btn_exclude.Image = global::EvviZo.My.Resources.Resources.cross;
 			btn_exclude.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			btn_exclude.Location = new System.Drawing.Point(40, 24);
 			btn_exclude.Name = "btn_exclude";
@@ -361,7 +361,7 @@ namespace EvviZo
 			//
 			btn_move.Font = new System.Drawing.Font("HGP明朝E", 15.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
 			btn_move.ForeColor = System.Drawing.Color.White;
-			btn_move.Image = global::My.Resources.Resources.arrow_redo;
+			btn_move.Image = global::EvviZo.My.Resources.Resources.arrow_redo;
 			btn_move.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			btn_move.Location = new System.Drawing.Point(40, 192);
 			btn_move.Name = "btn_move";
@@ -403,7 +403,7 @@ namespace EvviZo
 			btn_cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel;
 			btn_cancel.Font = new System.Drawing.Font("HGP明朝E", 15.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
 			btn_cancel.ForeColor = System.Drawing.Color.White;
-			btn_cancel.Image = global::My.Resources.Resources.undo_14_16;
+			btn_cancel.Image = global::EvviZo.My.Resources.Resources.undo_14_16;
 			btn_cancel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			btn_cancel.Location = new System.Drawing.Point(332, 400);
 			btn_cancel.Name = "btn_cancel";
@@ -429,7 +429,7 @@ namespace EvviZo
 			btn_ok.DialogResult = System.Windows.Forms.DialogResult.OK;
 			btn_ok.Font = new System.Drawing.Font("HGP明朝E", 15.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
 			btn_ok.ForeColor = System.Drawing.Color.White;
-			btn_ok.Image = global::My.Resources.Resources.completed_16_16;
+			btn_ok.Image = global::EvviZo.My.Resources.Resources.completed_16_16;
 			btn_ok.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			btn_ok.Location = new System.Drawing.Point(532, 400);
 			btn_ok.Name = "btn_ok";
@@ -706,7 +706,7 @@ namespace EvviZo
 			tbx_cust_no_new.Size = new System.Drawing.Size(155, 31);
 			tbx_cust_no_new.TabIndex = 34;
 			tbx_cust_no_new.Text = "1";
-			tbx_cust_no_new.TextAlign = System.Drawing.HorizontalAlignment.Center;
+			tbx_cust_no_new.TextAlign = System.Windows.Forms.HorizontalAlignment.Center;
 			//
 			//lbl_cust_no_cur
 			//

@@ -6,6 +6,7 @@ using System.Data.SqlClient;
 using System.Diagnostics;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
+using MyProject = EvviZo.My.Resources;
 
 namespace EvviZo
 {

@@ -457,6 +457,13 @@ namespace EvviZo
 			public string deposits;
 			internal string disp_order;
 
+			// The name FormReceptionEpark uses for disp_order.
+			internal string a
+			{
+				get { return disp_order; }
+				set { disp_order = value; }
+			}
+
 			/// <summary>
 			/// Text fields start as empty strings so readers need no null checks; karte_no,
 			/// cust_name, pet_name and pet_kind are left null.

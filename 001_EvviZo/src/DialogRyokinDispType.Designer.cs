@@ -43,7 +43,7 @@ public partial class DialogRyokinDispType : Form
    public DialogRyokinDispType()
    {
       this.Load += new EventHandler(this.DialogRyokinDispType_Load);
-      cSRM004 = GlobalState.kk.zkn();
+      cSRM004 = (string)GlobalState.kk.zkn();
       Ret = 1;
       this.InitializeComponent();
    }

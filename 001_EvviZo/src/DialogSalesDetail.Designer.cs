@@ -511,9 +511,9 @@ public partial class DialogSalesDetail : Form
 
    private void btn_undo_exclude_Click(object sender, EventArgs e)
    {
-      if (MessageBox.Show(GlobalState.kk.aupk(), GlobalState.kk.aupl(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk) == DialogResult.Yes)
+      if (MessageBox.Show((string)GlobalState.kk.aupk(), (string)GlobalState.kk.aupl(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk) == DialogResult.Yes)
       {
-         int num = Conversions.ToInteger(row_sales[GlobalState.kk.zhz()]);
+         int num = Conversions.ToInteger(row_sales[(string)GlobalState.kk.zhz()]);
          using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
          {
             SqlCommand sqlCommand = sqlConnection.CreateCommand();
@@ -524,11 +524,11 @@ public partial class DialogSalesDetail : Form
                try
                {
                   StringBuilder stringBuilder = new StringBuilder();
-                  stringBuilder.Append(GlobalState.kk.yyj() + global::w.ac.TBL_SALES + GlobalState.kk.abpf());
-                  stringBuilder.Append(GlobalState.kk.aupm());
-                  stringBuilder.Append(GlobalState.kk.aupn());
-                  stringBuilder.Append(GlobalState.kk.aupo());
-                  stringBuilder.Append(GlobalState.kk.zia() + Conversions.ToString(num) + GlobalState.kk.yqa());
+                  stringBuilder.Append((string)GlobalState.kk.yyj() + global::w.ac.TBL_SALES + (string)GlobalState.kk.abpf());
+                  stringBuilder.Append((string)GlobalState.kk.aupm());
+                  stringBuilder.Append((string)GlobalState.kk.aupn());
+                  stringBuilder.Append((string)GlobalState.kk.aupo());
+                  stringBuilder.Append((string)GlobalState.kk.zia() + Conversions.ToString(num) + (string)GlobalState.kk.yqa());
                   sqlCommand.CommandText = stringBuilder.ToString();
                   sqlCommand.ExecuteNonQuery();
                   sqlCommand.Transaction.Commit();

@@ -8,6 +8,8 @@ using System.Drawing.Drawing2D;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
+using CommonTools = w.e;
+using AppConfig = w.ac;
 
 namespace EvviZo
 {

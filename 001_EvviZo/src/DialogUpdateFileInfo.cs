@@ -7,6 +7,7 @@ using System.Diagnostics;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using w;
+using mcs = global::w.ac;
 
 namespace EvviZo
 {

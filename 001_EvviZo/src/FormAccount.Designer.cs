@@ -576,8 +576,8 @@ namespace EvviZo
 		private PckCore.CustomerData _customer;
 		private global::System.Collections.Generic.List<PckCore.SpecData> _specList;
 		private PckCore.SpecData _editingSpec;
-		private PckCore.InsuranceSpec.DataSet_SpecIns _specIns;
-		private PckCore.InsuranceSpec.InsuranceType _insuranceType;
+		private global::w.ac.DataSet_SpecIns _specIns;
+		private global::w.ac.InsuranceType _insuranceType;
 		private string _insuranceName;
 		private global::System.Collections.Generic.List<FormAccount.AccountDataSet> _accountDataList;
 		private int _accountIndex;
@@ -585,7 +585,7 @@ namespace EvviZo
 		private bool _isMulti;
 		private int _multiScrollOffset;
 		private global::System.Data.DataTable _dtSpecSet;
-		internal global::System.Collections.Generic.List<PckCore.InsuranceSpec.DataSet_SpecDetailCopyPaste> specDetailCopyList;
+		internal global::System.Collections.Generic.List<global::w.ac.DataSet_SpecDetailCopyPaste> specDetailCopyList;
 		public global::System.Collections.Generic.List<object[]> spec_detail_copy_itemlist;
 		internal bool isSpecDetailCopied;
 		private bool _isClosing;

@@ -222,7 +222,7 @@ namespace EvviZo
 
 		private void ShowVaccineCertificate(DialogVaccineAddEdit Obj)
 			{
-				int num = w(Obj);
+				int num = wq(Obj);
 				if (num != -1 && Obj.jkq)
 				{
 					Obj.Visible = false;

@@ -312,7 +312,7 @@ namespace EvviZo
 					}
 					else if (Operators.CompareString(text3, global::g.kk.ynv(), false) == 0)
 					{
-						w(iROW, iDTL);
+						wq(iROW, iDTL);
 					}
 					else if (Operators.CompareString(text3, global::g.kk.ynw(), false) == 0)
 					{

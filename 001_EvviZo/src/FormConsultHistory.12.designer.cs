@@ -604,7 +604,7 @@ namespace EvviZo
 			return exists;
 		}
 
-		private bool w(string expected, int id)
+		private bool wq(string expected, int id)
 		{
 			var matches = false;
 			{

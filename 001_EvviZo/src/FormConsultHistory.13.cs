@@ -237,14 +237,14 @@ namespace EvviZo
 		/// mzp flag is set. When b is false, every section is included. Sections that return "" are
 		/// skipped.
 		/// </summary>
-		private string w(int a, bool b)
+		private string wq(int a, bool b)
 		{
 			var ret = new System.Text.StringBuilder();
 			// Output order is fixed: mzp[0], [1], [5], [6], [3], [4], then [2], which is not index
 			// order.
 			if (!b || this.mzp[0])
 			{
-				string s = this.g(a, b);
+				string s = this.gq(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
 				{
 					ret.Append(s);
@@ -390,7 +390,7 @@ namespace EvviZo
 		/// For each of the four headings found, inserts a fragment built from a field, s and b
 		/// right after the last ansu marker that comes before the heading.
 		/// </summary>
-		private void w(ref string info, string s, int b)
+		private void wq(ref string info, string s, int b)
 		{
 			int head01 = info.IndexOf((string)kk.abtx());
 			// A heading that is absent, or at index 0, is left unchanged.
@@ -492,7 +492,7 @@ namespace EvviZo
 		/// <summary>
 		/// Fills the basic-information template with the patient's values. A null row yields "".
 		/// </summary>
-		private string g(System.Data.DataRow dr)
+		private string gq(System.Data.DataRow dr)
 		{
 			// 基本情報
 			if (dr is null)
@@ -672,7 +672,7 @@ namespace EvviZo
 				}
 				if (rcMemoIDList.Count > 0)
 				{
-					memo.Append(this.w(rcMemoIDList, print));
+					memo.Append(this.wq(rcMemoIDList, print));
 				}
 				if (dcMemoIDList.Count > 0)
 				{

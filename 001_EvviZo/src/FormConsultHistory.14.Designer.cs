@@ -528,7 +528,7 @@ namespace EvviZo {
             }
         }
 
-        private string[] w(int itemId, string prefix)
+        private string[] wq(int itemId, string prefix)
         {
             string[] empty = new string[2];
             empty[0] = "";
@@ -578,7 +578,7 @@ namespace EvviZo {
             return result;
         }
 
-        internal void w(DialogPrintSettingBloodCerti settings)
+        internal void wq(DialogPrintSettingBloodCerti settings)
         {
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoep());
 
@@ -590,7 +590,7 @@ namespace EvviZo {
             else
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                var report = this.g(reportPath, settings);
+                var report = this.gq(reportPath, settings);
                 if ((report == null))
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
@@ -653,7 +653,7 @@ namespace EvviZo {
                 C1.C1Report.Section detail = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                 int top = default;
                 top = checked(top + 150);
-                C1.C1Report.C1Report subreport = this.w(reportPath, row);
+                C1.C1Report.C1Report subreport = this.wq(reportPath, row);
                 C1.C1Report.Field field = detail.Fields.Add(global::g.kk.aoid(), "", 0d, (double)top, subreport.Layout.Width, subreport.Sections.Detail.Height);
                 field.Subreport = subreport;
                 detail = null;
@@ -669,7 +669,7 @@ namespace EvviZo {
             }
         }
 
-        internal void w(DialogPrintSettingCertiNyoBen settings)
+        internal void wq(DialogPrintSettingCertiNyoBen settings)
         {
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoie());
 
@@ -681,7 +681,7 @@ namespace EvviZo {
             else
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                var report = this.w(reportPath, settings);
+                var report = this.wq(reportPath, settings);
                 if ((report == null))
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
@@ -694,7 +694,7 @@ namespace EvviZo {
             }
         }
 
-        internal C1.C1Report.C1Report w(string reportPath, DialogPrintSettingCertiNyoBen settings)
+        internal C1.C1Report.C1Report wq(string reportPath, DialogPrintSettingCertiNyoBen settings)
         {
             C1.C1Report.C1Report report = new C1.C1Report.C1Report();
             report.Load(reportPath, global::g.kk.aoib());

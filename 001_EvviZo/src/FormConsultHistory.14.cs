@@ -90,7 +90,7 @@ namespace EvviZo
 				}
 				else
 				{
-					this.w(ref sTemplate, this.mxo, nSeq);
+					this.wq(ref sTemplate, this.mxo, nSeq);
 				}
 				result = sTemplate;
 			}
@@ -226,7 +226,7 @@ namespace EvviZo
 				}
 				else
 				{
-					this.w(ref text, this.mxq, nHospNo);
+					this.wq(ref text, this.mxq, nHospNo);
 				}
 				result = text;
 			}
@@ -361,7 +361,7 @@ namespace EvviZo
 				else
 				{
 					int hospNo = Conversions.ToInteger(dataTable.Rows[0]["HOSP_NO"]);
-					this.w(ref text, this.mzd, hospNo);
+					this.wq(ref text, this.mzd, hospNo);
 				}
 				result = text;
 			}
@@ -445,7 +445,7 @@ namespace EvviZo
 			}
 			else
 			{
-				this.w(ref sEtc, template, nHospNo);
+				this.wq(ref sEtc, template, nHospNo);
 			}
 			result = sEtc;
 			return result;
@@ -755,7 +755,7 @@ namespace EvviZo
 					}
 					else
 					{
-						this.w(ref stringSteroidHistory, this.mxt, nHospNo);
+						this.wq(ref stringSteroidHistory, this.mxt, nHospNo);
 					}
 					result = stringSteroidHistory;
 				}
@@ -832,7 +832,7 @@ namespace EvviZo
 					{
 						stringSteriod = stringSteriod.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
 					}
-					this.w(ref stringSteriod, this.mxu, nHospNo);
+					this.wq(ref stringSteriod, this.mxu, nHospNo);
 				}
 				result = stringSteriod;
 			}
@@ -906,7 +906,7 @@ namespace EvviZo
 					// Ointments always have the marker removed in this mode, whatever their
 					// side-effect notes say.
 					stringSteroidHistory = stringSteroidHistory.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
-					this.w(ref stringSteroidHistory, this.mxv, nHospNo);
+					this.wq(ref stringSteroidHistory, this.mxv, nHospNo);
 				}
 				result = stringSteroidHistory;
 			}
@@ -990,7 +990,7 @@ namespace EvviZo
 				}
 				else
 				{
-					this.w(ref text, this.mxw, nHospNo);
+					this.wq(ref text, this.mxw, nHospNo);
 				}
 				result = text;
 			}
@@ -1031,7 +1031,7 @@ namespace EvviZo
 				text = oldValue.Replace("<IMG_SRC_CARTE_BODY_CATEGORY_ALLERGY_DERMATO_01>", newValue);
 				// w is applied before the note placeholders are filled, so the notes text itself
 				// never passes through w.
-				this.w(ref text, this.myy, nHospNo);
+				this.wq(ref text, this.myy, nHospNo);
 				string value = "";
 				// COMMENT_ORAL_ALLE is converted without a null check. The specific-allergy
 				// comment stays empty when myl has no row.

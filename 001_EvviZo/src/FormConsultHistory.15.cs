@@ -496,7 +496,7 @@ namespace EvviZo
             }
         }
 
-        private void w(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void wq(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)
@@ -555,7 +555,7 @@ namespace EvviZo
         /// コメント情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void w(SqlCommand sql_cmd)
+        private void wq(SqlCommand sql_cmd)
         {
             try
             {
@@ -764,7 +764,7 @@ namespace EvviZo
         /// 尿検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void g(SqlCommand sql_cmd)
+        private void gq(SqlCommand sql_cmd)
         {
             try
             {

@@ -50,7 +50,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.w(ref s, BlockMarkerA, num);
+                    this.wq(ref s, BlockMarkerA, num);
                 }
 
                 string str = "";
@@ -130,7 +130,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    s = s.Replace((string)ResourceStrings.ansl(), this.g(dataRow2));
+                    s = s.Replace((string)ResourceStrings.ansl(), this.gq(dataRow2));
                     s = s.Replace((string)ResourceStrings.anto(), str5);
                 }
                 if (Operators.CompareString(str6, "", false) != 0)
@@ -373,7 +373,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.w(ref s, BlockMarkerC, num);
+                    this.wq(ref s, BlockMarkerC, num);
                 }
                 string s2;
                 try
@@ -454,7 +454,7 @@ namespace EvviZo
             string text2 = Conversions.ToString(dataRow[(string)ResourceStrings.ansi()]).Replace((string)ResourceStrings.ypq(), (string)ResourceStrings.anrp());
             template = template.Replace((string)ResourceStrings.ansj(), str);
             template = template.Replace((string)ResourceStrings.ansk(), text);
-            template = template.Replace((string)ResourceStrings.ansl(), this.g(dataRow2));
+            template = template.Replace((string)ResourceStrings.ansl(), this.gq(dataRow2));
             template = template.Replace((string)ResourceStrings.ansm(), text2);
             return template;
         }
@@ -539,7 +539,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.w(ref s, BlockMarkerB, num);
+                    this.wq(ref s, BlockMarkerB, num);
                 }
                 string text = "";
                 string text2 = "";
@@ -621,7 +621,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.w(ref s, BlockMarkerD, num);
+                    this.wq(ref s, BlockMarkerD, num);
                 }
                 string text = Conversions.ToString(dataRow[(string)ResourceStrings.ypb()]);
                 text = text.Replace((string)ResourceStrings.ypq(), (string)ResourceStrings.anrp());
@@ -669,7 +669,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.w(ref text, BlockMarkerE, num);
+                    this.wq(ref text, BlockMarkerE, num);
                 }
                 string text2;
                 try

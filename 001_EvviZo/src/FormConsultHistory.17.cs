@@ -542,39 +542,6 @@ namespace EvviZo
 		}
 
         /// <summary>
-        /// 画像があるかどうかのチェック
-        /// </summary>
-		private bool ExistsImage(int seqNo)
-		{
-            bool functionReturnValue = false;
-
-            SqlConnection gnw;
-			
-			string strsql;
-			SqlCommand gny;
-
-			try {
-				gnw = new SqlConnection(modTacker.db_cnn_str);
-				using (gnw) {
-					gnw.Open();
-					strsql = "select Count(" + modTacker.CLM_ID + ") from " + modTacker.TBL_IMAGES + " where " + modTacker.CLM_SEQ + " = " + seqNo + " and " + modTacker.CLM_DEL_FLG + " = 0";
-					gny = new SqlCommand(strsql, gnw);
-
-					// True when at least one undeleted image row has this sequence number; any
-					// database error gives false.
-					functionReturnValue = (Conversions.ToInteger(gny.ExecuteScalar()) > 0);
-				}
-
-			} catch (Exception ex) {
-				ProjectData.SetProjectError(ex);
-				Exception exx = ex;
-				ProjectData.ClearProjectError();
-			}
-
-            return functionReturnValue;
-        }
-		
-        /// <summary>
         /// 画像一覧編集チェンジing
         /// </summary>
         private void Mode_Img_Change(object sender, EventArgs e)

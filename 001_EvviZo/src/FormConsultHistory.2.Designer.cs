@@ -25,50 +25,6 @@ public partial class FormConsultHistory : Form
 		}
 	}
 
-	internal virtual Button ContentPanel3
-	{
-		get
-		{
-			return nomiPrintButton;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			EventHandler value2 = nomiPrintButton_Click;
-			if (nomiPrintButton != null)
-			{
-				nomiPrintButton.Click -= value2;
-			}
-			nomiPrintButton = value;
-			if (nomiPrintButton != null)
-			{
-				nomiPrintButton.Click += value2;
-			}
-		}
-	}
-
-	internal virtual Button FilterGroupBox
-	{
-		get
-		{
-			return nomiDelButton;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			EventHandler value2 = nomiDelButton_Click;
-			if (nomiDelButton != null)
-			{
-				nomiDelButton.Click -= value2;
-			}
-			nomiDelButton = value;
-			if (nomiDelButton != null)
-			{
-				nomiDelButton.Click += value2;
-			}
-		}
-	}
-
 	internal virtual Panel ExportDropDown
 	{
 		get
@@ -131,32 +87,6 @@ public partial class FormConsultHistory : Form
 		set
 		{
 			label59 = value;
-		}
-	}
-
-	internal virtual Label ExportButton
-	{
-		get
-		{
-			return label65;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			label65 = value;
-		}
-	}
-
-	internal virtual Label DetailLabel
-	{
-		get
-		{
-			return label66;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			label66 = value;
 		}
 	}
 
@@ -239,32 +169,6 @@ public partial class FormConsultHistory : Form
 		}
 	}
 
-	internal virtual Label AllRadio
-	{
-		get
-		{
-			return kyInjectNoLabel;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			kyInjectNoLabel = value;
-		}
-	}
-
-	internal virtual Label ResetButton
-	{
-		get
-		{
-			return kyDateLabel;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			kyDateLabel = value;
-		}
-	}
-
 	internal virtual Label WeightLabel2
 	{
 		get
@@ -275,32 +179,6 @@ public partial class FormConsultHistory : Form
 		set
 		{
 			kyAreaLabel = value;
-		}
-	}
-
-	internal virtual Label ColumnLabel
-	{
-		get
-		{
-			return label63;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			label63 = value;
-		}
-	}
-
-	internal virtual Label ValueLabel
-	{
-		get
-		{
-			return kyInjectNoCapLabel;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			kyInjectNoCapLabel = value;
 		}
 	}
 
@@ -352,50 +230,6 @@ public partial class FormConsultHistory : Form
 		}
 	}
 
-	internal virtual DropDownButton LayoutSizer
-	{
-		get
-		{
-			return vaNewDropDownButton;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			MouseEventHandler value2 = vaNewDropDownButton_MouseClick;
-			if (vaNewDropDownButton != null)
-			{
-				vaNewDropDownButton.MouseClick -= value2;
-			}
-			vaNewDropDownButton = value;
-			if (vaNewDropDownButton != null)
-			{
-				vaNewDropDownButton.MouseClick += value2;
-			}
-		}
-	}
-
-	internal virtual DropDownButton HistoryBrowser
-	{
-		get
-		{
-			return nomiDropDownButton;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			MouseEventHandler value2 = nomiDropDownButton_MouseClick;
-			if (nomiDropDownButton != null)
-			{
-				nomiDropDownButton.MouseClick -= value2;
-			}
-			nomiDropDownButton = value;
-			if (nomiDropDownButton != null)
-			{
-				nomiDropDownButton.MouseClick += value2;
-			}
-		}
-	}
-
 	internal virtual DropDownButton ViewDropDown
 	{
 		get
@@ -415,54 +249,6 @@ public partial class FormConsultHistory : Form
 			{
 				kyDropDownButton.MouseClick += value2;
 			}
-		}
-	}
-
-	internal virtual DropDownButton DateComboBox
-	{
-		get
-		{
-			return fiDropDownButton;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			MouseEventHandler value2 = fiDropDownButton_MouseClick;
-			if (fiDropDownButton != null)
-			{
-				fiDropDownButton.MouseClick -= value2;
-			}
-			fiDropDownButton = value;
-			if (fiDropDownButton != null)
-			{
-				fiDropDownButton.MouseClick += value2;
-			}
-		}
-	}
-
-	internal virtual Panel ContentPanel
-	{
-		get
-		{
-			return imageDataPanel;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			imageDataPanel = value;
-		}
-	}
-
-	internal virtual Panel FilterDropDown2
-	{
-		get
-		{
-			return imageDataPanelC;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			imageDataPanelC = value;
 		}
 	}
 
@@ -572,19 +358,6 @@ public partial class FormConsultHistory : Form
 		set
 		{
 			imageDataPageCurLabel = value;
-		}
-	}
-
-	internal virtual Panel HistoryGrid
-	{
-		get
-		{
-			return imageDataPagePanel;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			imageDataPagePanel = value;
 		}
 	}
 
@@ -711,71 +484,6 @@ public partial class FormConsultHistory : Form
 		}
 	}
 
-	internal virtual C1FlexGrid TypeComboBox
-	{
-		get
-		{
-			return datetimeGrid;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			KeyPressEventHandler value2 = datetimeGrid_KeyPress;
-			KeyEventHandler value3 = datetimeGrid_KeyDown;
-			BeforeMouseDownEventHandler value4 = datetimeGrid_BeforeMouseDown;
-			MouseEventHandler value5 = datetimeGrid_MouseUp;
-			MouseEventHandler value6 = datetimeGrid_MouseDown;
-			RowColEventHandler value7 = datetimeGrid_CellChecked;
-			EventHandler value8 = datetimeGrid_DoubleClick;
-			EventHandler value9 = datetimeGrid_SelChange;
-			if (datetimeGrid != null)
-			{
-				((Control)datetimeGrid).KeyPress -= value2;
-				((Control)datetimeGrid).KeyDown -= value3;
-				((C1FlexGridBase)datetimeGrid).BeforeMouseDown -= value4;
-				((Control)datetimeGrid).MouseUp -= value5;
-				((Control)datetimeGrid).MouseDown -= value6;
-				((C1FlexGridBase)datetimeGrid).CellChecked -= value7;
-				((Control)datetimeGrid).DoubleClick -= value8;
-				((C1FlexGridBase)datetimeGrid).SelChange -= value9;
-			}
-			datetimeGrid = value;
-			if (datetimeGrid != null)
-			{
-				((Control)datetimeGrid).KeyPress += value2;
-				((Control)datetimeGrid).KeyDown += value3;
-				((C1FlexGridBase)datetimeGrid).BeforeMouseDown += value4;
-				((Control)datetimeGrid).MouseUp += value5;
-				((Control)datetimeGrid).MouseDown += value6;
-				((C1FlexGridBase)datetimeGrid).CellChecked += value7;
-				((Control)datetimeGrid).DoubleClick += value8;
-				((C1FlexGridBase)datetimeGrid).SelChange += value9;
-			}
-		}
-	}
-
-	internal virtual C1FlexGrid FilterDropDown
-	{
-		get
-		{
-			return oneGrid;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			OwnerDrawCellEventHandler value2 = oneGrid_OwnerDrawCell;
-			if (oneGrid != null)
-			{
-				((C1FlexGridBase)oneGrid).OwnerDrawCell -= value2;
-			}
-			oneGrid = value;
-			if (oneGrid != null)
-			{
-				((C1FlexGridBase)oneGrid).OwnerDrawCell += value2;
-			}
-		}
-	}
-
 	internal virtual C1Chart Chart
 	{
 		get
@@ -811,19 +519,6 @@ public partial class FormConsultHistory : Form
 				((C1FlexGridBase)historyGrid).OwnerDrawCell += value2;
 				((Control)historyGrid).Paint += value3;
 			}
-		}
-	}
-
-	internal virtual Panel ChartPanel
-	{
-		get
-		{
-			return typicalPanel;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			typicalPanel = value;
 		}
 	}
 
@@ -973,19 +668,6 @@ public partial class FormConsultHistory : Form
 			{
 				kngraphCloseButton.Click += value2;
 			}
-		}
-	}
-
-	internal virtual GroupBox GroupBox1
-	{
-		get
-		{
-			return groupBox1;
-		}
-		[MethodImpl(MethodImplOptions.Synchronized)]
-		set
-		{
-			groupBox1 = value;
 		}
 	}
 

@@ -12,45 +12,6 @@ namespace EvviZo
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
 		/// <summary>
-		/// Each property below exposes one designer field under another name, and its setter moves
-		/// that control's event subscriptions whenever the field is reassigned. The properties are
-		/// virtual. A derived override of a setter that does not call the base setter gets the
-		/// control but none of the wiring.
-		/// </summary>
-		internal virtual C1.Win.C1FlexGrid.C1FlexGrid HistoryGrid
-		{
-			get
-			{
-                C1.Win.C1FlexGrid.C1FlexGrid tempLocalVar = ekarteConsultDateGrid;
-                return tempLocalVar;
-			}
-			// Synchronized on an instance member locks on the form object itself. Any other code
-			// that locks on this form waits on these setters, and the reverse. The lock covers
-			// only the setter; the getter above reads the field without taking it.
-			[MethodImpl(MethodImplOptions.Synchronized)]
-			set
-			{
-                // Detaching before the swap and attaching after it is what keeps exactly one
-                // subscription. Assigning the same grid again removes the handler and adds it
-                // back. Assigning a different grid moves the handler, so the old grid no longer
-                // calls into this form. Removal works even though a new delegate is built on each
-                // call, because delegate equality compares target and method. The null checks let
-                // null be assigned: the field is left null and SelChange stays unhooked until a
-                // grid is set again.
-                System.EventHandler eventDelegate = ekarteConsultDateGrid_SelChange;
-                if (ekarteConsultDateGrid != null)
-                {
-                    ekarteConsultDateGrid.SelChange -= eventDelegate;
-                }
-                ekarteConsultDateGrid = value;
-                if (ekarteConsultDateGrid != null)
-                {
-                    ekarteConsultDateGrid.SelChange += eventDelegate;
-                }
-			}
-		}
-
-		/// <summary>
 		/// This property is backed by ekarteAddConsultButton. Each record-adding button from here
 		/// down to ConsultPanel41 carries exactly one Click subscription, moved by its setter.
 		/// </summary>

@@ -538,7 +538,7 @@ namespace EvviZo
 			this.nah.Hide();
 		}
 
-		private void w(object sender, C1.C1Report.ReportEventArgs e)
+		private void wq(object sender, C1.C1Report.ReportEventArgs e)
 		{
 		}
 

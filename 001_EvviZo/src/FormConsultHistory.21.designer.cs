@@ -13,21 +13,6 @@ namespace EvviZo
 {
     public partial class FormConsultHistory : Form
     {
-        protected override void Dispose(bool disposing)
-        {
-            try
-            {
-                if (disposing && ljm is not null)
-                {
-                    ljm.Dispose();
-                }
-            }
-            finally
-            {
-                base.Dispose(disposing);
-            }
-        }
-
         private partial class fd
         {
             public delegate void kh(object sender, MouseEventArgs e);

@@ -482,7 +482,7 @@ namespace EvviZo
 
 		private void SaveVital(DataSet_Vital vital, string date)
 		{
-			w(vital, date);
+			wq(vital, date);
 		}
 
 		private void UpdateLastVisit(string date, ref w.a customer)

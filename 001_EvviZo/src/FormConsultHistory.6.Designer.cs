@@ -581,90 +581,6 @@ namespace EvviZo
             }
         }
 
-        internal virtual Label Label6
-        {
-            get
-            {
-                Label result = this._Label6;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label6 = value;
-            }
-        }
-
-        internal virtual Label Label5
-        {
-            get
-            {
-                Label result = this._Label5;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label5 = value;
-            }
-        }
-
-        internal virtual Label Label4
-        {
-            get
-            {
-                Label result = this._Label4;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label4 = value;
-            }
-        }
-
-        internal virtual Label Label3
-        {
-            get
-            {
-                Label result = this._Label3;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label3 = value;
-            }
-        }
-
-        internal virtual Label Label2
-        {
-            get
-            {
-                Label result = this._Label2;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label2 = value;
-            }
-        }
-
-        internal virtual Label Label1
-        {
-            get
-            {
-                Label result = this._Label1;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label1 = value;
-            }
-        }
-
         internal virtual Label Label34
         {
             get
@@ -791,20 +707,6 @@ namespace EvviZo
             }
         }
 
-        internal virtual Label Label25
-        {
-            get
-            {
-                Label result = this._Label25;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label25 = value;
-            }
-        }
-
         internal virtual Label Label24
         {
             get
@@ -861,20 +763,6 @@ namespace EvviZo
             }
         }
 
-        internal virtual Label Label20
-        {
-            get
-            {
-                Label result = this._Label20;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label20 = value;
-            }
-        }
-
         internal virtual Label Label19
         {
             get
@@ -903,20 +791,6 @@ namespace EvviZo
             }
         }
 
-        internal virtual Label Label17
-        {
-            get
-            {
-                Label result = this._Label17;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label17 = value;
-            }
-        }
-
         internal virtual Label Label16
         {
             get
@@ -942,48 +816,6 @@ namespace EvviZo
             set
             {
                 this._Label15 = value;
-            }
-        }
-
-        internal virtual Label Label14
-        {
-            get
-            {
-                Label result = this._Label14;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label14 = value;
-            }
-        }
-
-        internal virtual Label Label13
-        {
-            get
-            {
-                Label result = this._Label13;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label13 = value;
-            }
-        }
-
-        internal virtual Label Label12
-        {
-            get
-            {
-                Label result = this._Label12;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Label12 = value;
             }
         }
 
@@ -1336,20 +1168,6 @@ namespace EvviZo
             set
             {
                 this._Label36 = value;
-            }
-        }
-
-        internal virtual Button Button1
-        {
-            get
-            {
-                Button result = this._Button1;
-                return result;
-            }
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set
-            {
-                this._Button1 = value;
             }
         }
 

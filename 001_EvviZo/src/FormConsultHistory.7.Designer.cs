@@ -133,21 +133,6 @@ namespace EvviZo
 			}
 		}
 
-		internal virtual global::System.Windows.Forms.GroupBox s
-		{
-			get
-			{
-				global::System.Windows.Forms.GroupBox result;
-				result = this.mrd;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				this.mrd = value;
-			}
-		}
-
 		internal virtual global::System.Windows.Forms.Button wN
 		{
 			get
@@ -223,21 +208,6 @@ namespace EvviZo
 				{
 					this.mrg.CheckedChanged += eventHandler;
 				}
-			}
-		}
-
-		internal virtual global::System.Windows.Forms.GroupBox d
-		{
-			get
-			{
-				global::System.Windows.Forms.GroupBox result;
-				result = this.mrh;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				this.mrh = value;
 			}
 		}
 
@@ -346,21 +316,6 @@ namespace EvviZo
 			}
 		}
 
-		internal virtual global::System.Windows.Forms.GroupBox y
-		{
-			get
-			{
-				global::System.Windows.Forms.GroupBox result;
-				result = this.mrp;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				this.mrp = value;
-			}
-		}
-
 		internal virtual global::System.Windows.Forms.Label cj
 		{
 			get
@@ -442,35 +397,6 @@ namespace EvviZo
 				{
 					this.mrt.MouseLeave += eventHandler;
 					this.mrt.MouseEnter += eventHandler2;
-				}
-			}
-		}
-
-		internal virtual global::System.Windows.Forms.PictureBox t
-		{
-			get
-			{
-				global::System.Windows.Forms.PictureBox result;
-				result = this.mru;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				global::System.EventHandler eventHandler = new global::System.EventHandler(this.nbz);
-				global::System.EventHandler eventHandler2 = new global::System.EventHandler(this.nby);
-				bool flag = this.mru != null;
-				if (flag)
-				{
-					this.mru.MouseLeave -= eventHandler;
-					this.mru.MouseEnter -= eventHandler2;
-				}
-				this.mru = value;
-				flag = (this.mru != null);
-				if (flag)
-				{
-					this.mru.MouseLeave += eventHandler;
-					this.mru.MouseEnter += eventHandler2;
 				}
 			}
 		}

@@ -271,7 +271,7 @@ namespace EvviZo
 			string kind = (string)g.kk.ahiq();
 			// The same title string is passed here and to wvk in ww, so both paths for this exam
 			// use one caption.
-			this.w(title, kind, examId);
+			this.wq(title, kind, examId);
 		}
 
 		private string wvl(int examId)
@@ -419,14 +419,14 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqj();
 			string kind = (string)g.kk.ahjr();
-			this.w(title, kind, examId);
+			this.wq(title, kind, examId);
 		}
 
 		/// <summary>
 		/// The template is read once, and each id gets its own block in list order. An empty list
 		/// still queries the template and returns "".
 		/// </summary>
-		private string w(List<int> ids)
+		private string wq(List<int> ids)
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
@@ -449,8 +449,8 @@ namespace EvviZo
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// mxr selects the first table branch in w(int, string, string).
-				builder.Append(this.w(examId, this.mxr, template));
+				// mxr selects the first table branch in wq(int, string, string).
+				builder.Append(this.wq(examId, this.mxr, template));
 			}
 			return builder.ToString();
 		}
@@ -524,7 +524,7 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqg();
 			string kind = (string)g.kk.amlz();
-			this.w(title, kind, examId);
+			this.wq(title, kind, examId);
 		}
 
 		private string nak(List<int> ids)
@@ -550,8 +550,8 @@ namespace EvviZo
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// mxs selects the second table branch in w(int, string, string).
-				builder.Append(this.w(examId, this.mxs, template));
+				// mxs selects the second table branch in wq(int, string, string).
+				builder.Append(this.wq(examId, this.mxs, template));
 			}
 			return builder.ToString();
 		}
@@ -623,7 +623,7 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqd();
 			string kind = (string)g.kk.amlv();
-			this.w(title, kind, examId);
+			this.wq(title, kind, examId);
 		}
 
 		/// <summary>
@@ -632,7 +632,7 @@ namespace EvviZo
 		/// nor mxs reads no record and gets a fixed title and judgement. Strings are immutable, so
 		/// the caller's template is left unchanged and can be reused for every id.
 		/// </summary>
-		private string w(int examId, string kind, string template)
+		private string wq(int examId, string kind, string template)
 		{
 			DataTable dataTable = new DataTable();
 			string title = "";
@@ -846,7 +846,7 @@ namespace EvviZo
 			}
 			if (secondIds.Count > 0)
 			{
-				body.Append(this.w(secondIds, itemTemplate));
+				body.Append(this.wq(secondIds, itemTemplate));
 			}
 			if (thirdIds.Count > 0)
 			{

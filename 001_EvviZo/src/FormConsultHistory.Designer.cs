@@ -830,20 +830,6 @@ namespace EvviZo
 			}
 		}
 
-		internal virtual Label Label3
-		{
-			get
-			{
-				Label label = _Label3;
-				return label;
-			}
-			[MethodImpl(MethodImplOptions.Synchronized)]
-			set
-			{
-				_Label3 = value;
-			}
-		}
-
 		internal virtual Label lblKloc
 		{
 			get
@@ -855,20 +841,6 @@ namespace EvviZo
 			set
 			{
 				LabelKloc = value;
-			}
-		}
-
-		internal virtual Label Label6
-		{
-			get
-			{
-				Label label = _Label6;
-				return label;
-			}
-			[MethodImpl(MethodImplOptions.Synchronized)]
-			set
-			{
-				_Label6 = value;
 			}
 		}
 
@@ -1173,34 +1145,6 @@ namespace EvviZo
 			set
 			{
 				_CheckBox1 = value;
-			}
-		}
-
-		internal virtual Label Label2
-		{
-			get
-			{
-				Label label = _Label2;
-				return label;
-			}
-			[MethodImpl(MethodImplOptions.Synchronized)]
-			set
-			{
-				_Label2 = value;
-			}
-		}
-
-		internal virtual Label Label10
-		{
-			get
-			{
-				Label label = _Label10;
-				return label;
-			}
-			[MethodImpl(MethodImplOptions.Synchronized)]
-			set
-			{
-				_Label10 = value;
 			}
 		}
 

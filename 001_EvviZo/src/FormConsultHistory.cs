@@ -986,7 +986,7 @@ namespace EvviZo
             {
                 // SelectedIndexChanging is raised before the docking tab moves to the new page, so
                 // its handler runs while the old page is still selected.
-                C1.Win.C1Command.SelectedIndexChangingEventHandler selectedIndexChangingEventHandler = w;
+                C1.Win.C1Command.SelectedIndexChangingEventHandler selectedIndexChangingEventHandler = wq;
                 if (withEventsField_C1DockingTab1 != null)
                 {
                     withEventsField_C1DockingTab1.SelectedIndexChanging -= selectedIndexChangingEventHandler;

@@ -253,11 +253,11 @@ namespace EvviZo {
                 try {
                     cn.Open();
                     global::System.Data.SqlClient.SqlCommand cmd = cn.CreateCommand();
-                    // The UPDATE from w(vital) and the follow-up command in a(cmd, vital) share
+                    // The UPDATE from wq(vital) and the follow-up command in a(cmd, vital) share
                     // one transaction. If either one throws, Commit is skipped, and disposing the
                     // connection rolls both back.
                     cmd.Transaction = cn.BeginTransaction();
-                    cmd.CommandText = this.w(vital);
+                    cmd.CommandText = this.wq(vital);
                     cmd.ExecuteNonQuery();
                     this.a(cmd, vital);
                     cmd.Transaction.Commit();
@@ -379,7 +379,7 @@ namespace EvviZo {
             }
             global::System.String message = "";
             // The record is checked as a medical memo before a confirmation message is built and
-            // passed with the id to w(first, second, id).
+            // passed with the id to wq(first, second, id).
             if (!this.a(FormConsultHistory.ConsultTypeEnum.MedicalMemo, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.aoex(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
                 this.wsh();
@@ -387,11 +387,11 @@ namespace EvviZo {
             else {
                 global::System.String first = (string)global::g.kk.anoc();
                 global::System.String second = (string)global::g.kk.afvt();
-                this.w(first, second, id);
+                this.wq(first, second, id);
             }
         }
         
-        private global::System.String w(global::System.Collections.Generic.List<global::System.String> lines) {
+        private global::System.String wq(global::System.Collections.Generic.List<global::System.String> lines) {
             if (lines.Count == 0) {
                 return "";
             }
@@ -464,7 +464,7 @@ namespace EvviZo {
                 content.Append(this.wvl(thirdId));
             }
             if (fourthIds.Count > 0) {
-                content.Append(this.w(fourthIds));
+                content.Append(this.wq(fourthIds));
             }
             if (fifthIds.Count > 0) {
                 content.Append(this.nak(fifthIds));
@@ -590,7 +590,7 @@ namespace EvviZo {
             }
             global::System.String message = "";
             // The same check is made as in the blood-test editor. Here a success builds a message
-            // pair for w(first, second, id) instead of opening the editor.
+            // pair for wq(first, second, id) instead of opening the editor.
             if (!this.a(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.anqp(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
                 this.wsh();
@@ -598,7 +598,7 @@ namespace EvviZo {
             else {
                 global::System.String first = (string)global::g.kk.anqq();
                 global::System.String second = (string)global::g.kk.anqr();
-                this.w(first, second, id);
+                this.wq(first, second, id);
             }
         }
     }

@@ -381,7 +381,7 @@ namespace EvviZo
                             {
 
                                 if (File.Exists(s))
-                                    wv(s);
+                                    ReadCardFile(s);
 
                                 if (prc.HasExited)
                                     break;
@@ -465,7 +465,7 @@ namespace EvviZo
                     {
 
                         if (File.Exists(s))
-                            wv(s);
+                            ReadCardFile(s);
 
                         if (prc.HasExited)
                             break;

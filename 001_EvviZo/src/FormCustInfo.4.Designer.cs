@@ -336,7 +336,7 @@ namespace EvviZo
 
             // 現在表示している顧客の情報
             w.a fm_cust_current = nqt.mw();
-            w.x fe_pet_selected = nqu.a();
+            w.x fe_pet_selected = nqu.Clone();
 
             // - - - - - - - - - - - - - - - - - -
 
@@ -706,12 +706,6 @@ namespace EvviZo
         }
         /// <summary>
         ///     SQL の文字列リテラル内に置く値の単一引用符を二重にする。 </summary>
-        private static object EscapeSqlLiteral(object value)
-        {
-            string text = value as string;
-            return text != null ? text.Replace("'", "''") : value;
-        }
-
         /// <summary>
         ///  通知ウィンドウを表示する。
         /// </summary>

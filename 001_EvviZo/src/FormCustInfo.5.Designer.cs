@@ -15,17 +15,12 @@ namespace EvviZo
 {
 	public partial class FormCustInfo : Form
 	{
-		private static string EscapeSqlLiteral(string value)
-		{
-			return value == null ? null : value.Replace("'", "''");
-		}
-
 		private void wb(string imagePath)
 		{
             Image image = global::w.e.CreateImage(imagePath);
             DateTime now = DateAndTime.Now;
             string timestamp = now.ToString((string)kk.ydn());
-            string imageText = this.w(image);
+            string imageText = this.GetImagePropertyText(image);
             DataTable existing = new DataTable();
             SqlDataAdapter adapter = new SqlDataAdapter((string)kk.ypv() + global::w.ac.TBL_FACEIMAGE + (string)kk.ypz() + Conversions.ToString(this.nqu.w) + (string)kk.alva(), global::w.ac.Q);
             try
@@ -210,7 +205,7 @@ namespace EvviZo
 		{
 			this.wxz();
 			global::w.e.h();
-			global::a.ab.Forms.MDIParentStart.mode = global::a.ab.Forms.MDIParentStart.MODE_RECEPTION;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -218,7 +213,7 @@ namespace EvviZo
 		{
 			this.wxz();
 			global::w.e.h();
-			global::a.ab.Forms.MDIParentStart.mode = global::a.ab.Forms.MDIParentStart.MODE_RESERVE;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -226,7 +221,7 @@ namespace EvviZo
 		{
 			this.wxz();
 			global::w.e.h();
-			global::a.ab.Forms.MDIParentStart.mode = global::a.ab.Forms.MDIParentStart.MODE_SEARCH;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -403,7 +398,7 @@ namespace EvviZo
 		{
 		}
 
-		private void e(object sender, global::C1.Win.C1FlexGrid.RangeEventArgs args)
+		private void FindSelectedPet(object sender, global::C1.Win.C1FlexGrid.RangeEventArgs args)
 		{
             C1.Win.C1FlexGrid.C1FlexGrid grid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
             if (grid.Row >= 0 & grid.Row <= grid.Rows.Count - 1)
@@ -558,7 +553,7 @@ namespace EvviZo
                 string colName = grid.Cols[e.Col].Name;
                 if (Operators.CompareString(colName, (string)kk.alsn(), false) == 0)
                 {
-                    if (global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")) != 0)
+                    if (Operators.ConditionalCompareObjectNotEqual(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
                         e.Style = grid.Styles[this.nqj];
                     }
@@ -580,7 +575,7 @@ namespace EvviZo
                 string colName = grid.Cols[e.Col].Name;
                 if (Operators.CompareString(colName, (string)kk.aeev(), false) == 0)
                 {
-                    if (global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")) != 0)
+                    if (Operators.ConditionalCompareObjectNotEqual(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
                         e.Style = grid.Styles[this.nqk];
                     }

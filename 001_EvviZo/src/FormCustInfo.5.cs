@@ -1,6 +1,5 @@
 using System;
 using System.Windows.Forms;
-using Peaks.Calendar7;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -409,7 +408,7 @@ namespace EvviZo
 	    /// Updates one sales row from the values in adr_data. Returns false and shows the error for
 	    /// any failure, including a failed conversion of the row values.
 	    /// </summary>
-	    private bool w(System.Data.DataRow adr_data) {
+	    private bool UpdateSalesRow(System.Data.DataRow adr_data) {
 	        bool ret = false;
 
 	        try {

@@ -134,7 +134,7 @@ namespace EvviZo
             }
 
             string deviceSetting = global::w.ag.xiw();
-            int deviceKind = global::w.ag.e();
+            int deviceKind = global::w.ag.GetRewriteCardKind();
             string deviceName = "";
             int initResult = -999;
             if (Operators.CompareString(deviceSetting, global::w.ac.py, false) == 0 & deviceKind == 1)

@@ -2,9 +2,7 @@ using C1.Win.C1FlexGrid;
 using C1.Win.C1Report;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using Newtone.ImageKit.Win.ImageKit;
-using PCKLibrary;
-using PCK_WaitFormLibrary;
+using Newtone.ImageKit.Win;
 using Peaks;
 using System;
 using System.Collections;
@@ -86,7 +84,7 @@ namespace EvviZo
 		private bool CheckDBServer()
 		{
 			StringBuilder stringBuilder = new StringBuilder();
-			stringBuilder.Append(Strings.vbCrLf + "〔ご注意〕" + Strings.vbCrLf);
+			stringBuilder.Append(Constants.vbCrLf + "〔ご注意〕" + Constants.vbCrLf);
 			bool result;
 			try
 			{
@@ -101,17 +99,17 @@ namespace EvviZo
 				SqlException ex3 = ex2 as SqlException;
 				if (ex3 != null)
 				{
-					stringBuilder.Append(Strings.vbCrLf + "データベースサーバを使用することはできません。" + Strings.vbCrLf);
-					stringBuilder.Append("エラー番号: " + Conversions.ToString(ex3.Number) + Strings.vbCrLf);
+					stringBuilder.Append(Constants.vbCrLf + "データベースサーバを使用することはできません。" + Constants.vbCrLf);
+					stringBuilder.Append("エラー番号: " + Conversions.ToString(ex3.Number) + Constants.vbCrLf);
 				}
 				else
 				{
-					stringBuilder.Append(Strings.vbCrLf + "データベースサーバのパスワードが適切でない恐れがあります。" + Strings.vbCrLf);
+					stringBuilder.Append(Constants.vbCrLf + "データベースサーバのパスワードが適切でない恐れがあります。" + Constants.vbCrLf);
 				}
-				stringBuilder.Append(Strings.vbCrLf + "本アプリケーションは起動時に利用環境の確認とデータベースの読み込みを行います。" + Strings.vbCrLf + "エラー内容:" + Strings.vbCrLf);
-				stringBuilder.Append(ex2.Message + Strings.vbCrLf + ex2.StackTrace);
+				stringBuilder.Append(Constants.vbCrLf + "本アプリケーションは起動時に利用環境の確認とデータベースの読み込みを行います。" + Constants.vbCrLf + "エラー内容:" + Constants.vbCrLf);
+				stringBuilder.Append(ex2.Message + Constants.vbCrLf + ex2.StackTrace);
 				global::w.e.WriteErrorLog(stringBuilder.ToString());
-				MessageBox.Show("予期しないエラーが発生しました。" + Strings.vbCrLf + "エラー内容を参照しErrorLog.txtの解析・修復を行うか、弊社カスタマーセンターにお問い合わせ下さい。" + Strings.vbCrLf + "エラー内容: " + ex2.Message, "起動エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show("予期しないエラーが発生しました。" + Constants.vbCrLf + "エラー内容を参照しErrorLog.txtの解析・修復を行うか、弊社カスタマーセンターにお問い合わせ下さい。" + Constants.vbCrLf + "エラー内容: " + ex2.Message, "起動エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				My.MyProject.Forms.MDIParentStart.FormEnd = true;
 				My.MyProject.Forms.MDIParentStart.Close();
 				result = false;
@@ -223,7 +221,7 @@ namespace EvviZo
 				{
 					ProjectData.SetProjectError(ex);
 					Exception ex2 = ex;
-					MessageBox.Show("データベースとの接続に失敗しました。" + Strings.vbCrLf + ex2.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					MessageBox.Show("データベースとの接続に失敗しました。" + Constants.vbCrLf + ex2.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					result = false;
 					ProjectData.ClearProjectError();
 					return result;
@@ -413,7 +411,7 @@ namespace EvviZo
 					ProjectData.SetProjectError(ex);
 					Exception ex2 = ex;
 					result = false;
-					MessageBox.Show("顧客情報の更新処理でエラーが発生しました。" + Strings.vbCrLf + ex2.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					MessageBox.Show("顧客情報の更新処理でエラーが発生しました。" + Constants.vbCrLf + ex2.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					ProjectData.ClearProjectError();
 				}
 				bool result3 = result;
@@ -658,7 +656,7 @@ namespace EvviZo
 			{
 				ProjectData.SetProjectError(ex);
 				Exception ex2 = ex;
-				MessageBox.Show("飼い主IDの保存に失敗しました。", "飼い主IDの保存でエラーが発生" + Strings.vbCrLf + ex2.Message, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show("飼い主IDの保存に失敗しました。", "飼い主IDの保存でエラーが発生" + Constants.vbCrLf + ex2.Message, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				result = false;
 				ProjectData.ClearProjectError();
 				return result;

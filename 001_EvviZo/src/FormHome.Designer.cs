@@ -11,6 +11,9 @@ namespace EvviZo
     using System.Runtime.CompilerServices;
     using System.Windows.Forms;
     using ACTable = global::w.ac;
+    using kk = global::g.kk;
+    using PublicFunction = global::w.e;
+    using SystemSetting = global::w.ag;
 
     [DesignerGenerated]
     public partial class FormHome : Form

@@ -1,4 +1,3 @@
-using a.ab.Forms;
 using C1.Win.C1Command;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
@@ -643,7 +642,7 @@ namespace EvviZo
 
 		private void ButtonReturn_Click(object sender, EventArgs e)
 		{
-			MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -702,9 +701,9 @@ namespace EvviZo
 			}
 			// Both the MDI parent and the customer-info child get the number before the mode
 			// switch. ReturnToMain then opens the record for that pet.
-			MDIParentStart.m_karte_no = strReserveId;
-			MDIParentStart.childFormCustInfo.m_karte_no_selected = strReserveId;
-			MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			global::a.ab.Forms.MDIParentStart.m_karte_no = strReserveId;
+			global::a.ab.Forms.MDIParentStart.childFormCustInfo.m_karte_no_selected = strReserveId;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -1648,14 +1647,14 @@ namespace EvviZo
 		private void LefttabArea_simple_Click(object sender, EventArgs e)
 		{
 			global::w.e.BeforeModeChange();
-			MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
 		private void LefttabArea_Reception_Click(object sender, EventArgs e)
 		{
 			global::w.e.BeforeModeChange();
-			MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 

@@ -166,6 +166,12 @@ namespace EvviZo
             }
         }
 
+        // Opens the adapter's port for the main window (MDIParentStart.SetNumberDisplay).
+        public void Initialize(Form owner)
+        {
+            Init();
+        }
+
         private bool Init()
         {
             // Only creates and opens a port when none is held. If one already exists it returns

@@ -36,6 +36,7 @@ namespace EvviZo
 			_receiveText = new StringBuilder();
 			_receiveText2 = new StringBuilder();
 			_sessionEntries = new List<SessionEntry>();
+			_session = new SessionInfo();
 			InitializeComponent();
 		}
 
@@ -222,6 +223,7 @@ namespace EvviZo
 		private void MDIParentStart_Load(object sender, EventArgs e)
 		{
 			_commandArgs = Environment.GetCommandLineArgs();
+			_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
 			_isServer = IsServer;
 			_productKind = global::w.e.xet();
 			SetSplashProgress(1);

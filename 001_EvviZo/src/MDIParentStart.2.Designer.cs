@@ -4,6 +4,7 @@ using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Data;
 using System.Windows.Forms;
+using MasterDataCache = global::w.ag;
 
 namespace EvviZo
 {

@@ -131,7 +131,7 @@ namespace EvviZo
 						// Hour up to 24 and minute up to 60 pass this check; month and day are
 						// rejected when non-numeric, above 12 or 31, or equal to the value
 						// returned by zfk().
-						if (!Versioned.IsNumeric(ss) || Operators.CompareString(ss, global::g.kk.zfk(), false) == 0 || Conversions.ToInteger(ss) > 12 || !Versioned.IsNumeric(sd) || Operators.CompareString(sd, global::g.kk.zfk(), false) == 0 || Conversions.ToInteger(sd) > 31 || !Versioned.IsNumeric(sh) || Conversions.ToInteger(sh) > 24 || !Versioned.IsNumeric(sn) || Conversions.ToInteger(sn) > 60)
+						if (!Versioned.IsNumeric(ss) || Operators.CompareString(ss, (string)global::g.kk.zfk(), false) == 0 || Conversions.ToInteger(ss) > 12 || !Versioned.IsNumeric(sd) || Operators.CompareString(sd, (string)global::g.kk.zfk(), false) == 0 || Conversions.ToInteger(sd) > 31 || !Versioned.IsNumeric(sh) || Conversions.ToInteger(sh) > 24 || !Versioned.IsNumeric(sn) || Conversions.ToInteger(sn) > 60)
 						{
 							continue;
 						}
@@ -215,7 +215,7 @@ namespace EvviZo
 							{
 								sArea = global::g.kk.adjb();
 							}
-							else if (Operators.CompareString(sId, global::g.kk.zch(), false) == 0)
+							else if (Operators.CompareString(sId, (string)global::g.kk.zch(), false) == 0)
 							{
 								sArea = global::g.kk.adjc();
 							}

@@ -246,7 +246,7 @@ namespace EvviZo {
 
         private void UpgradeDatabase(global::System.Data.SqlClient.SqlCommand @as)
         {
-			AddDoctorKeyRow(@as); w(@as); rlo(@as); x(@as); c(@as); g(@as); F(@as); b(@as); Q(@as); AddDoctorLimitRows(@as); k(@as); m(@as); C(@as); w9(@as); rnb(@as); W(@as); xdr(@as); xds(@as); xdt(@as); xea(@as); ww(@as); RemoveInvalidConsumptionTaxRows(@as); RemoveInvalidTaxRows(@as); o(@as); p(@as); Z(@as); I(@as); Y(@as); n(@as); f(@as); __n4b227777d4dd1fc61c6f884f(@as); i(@as); l(@as); u(@as); P(@as); wa(@as); xdu(@as); xdv(@as); xdw(@as); xdx(@as); xdy(@as); xdz(@as); xeb(@as); xec(@as); xed(@as); xee(@as); xef(@as); wx(@as); wc(@as); wg(@as); wF(@as); xeh(@as); xei(@as); xej(@as); wb(@as); xek(@as); xel(@as); xem(@as); xen(@as); xeo(@as);
+			AddDoctorKeyRow(@as); UpgradeDoctorTable(@as); UpgradeDocScheduleTable(@as); UpgradeDocReceeTable(@as); UpgradeDocMemoTable(@as); UpgradeDispCtlTable(@as); UpgradeCommentTable(@as); UpgradeUkeMainTable(@as); UpdateVersionInfo(@as); AddDoctorLimitRows(@as); k(@as); m(@as); C(@as); w9(@as); rnb(@as); W(@as); xdr(@as); xds(@as); xdt(@as); xea(@as); ww(@as); RemoveInvalidConsumptionTaxRows(@as); RemoveInvalidTaxRows(@as); o(@as); p(@as); Z(@as); I(@as); Y(@as); n(@as); f(@as); __n4b227777d4dd1fc61c6f884f(@as); i(@as); l(@as); u(@as); P(@as); wa(@as); xdu(@as); xdv(@as); xdw(@as); xdx(@as); xdy(@as); xdz(@as); xeb(@as); xec(@as); xed(@as); xee(@as); xef(@as); wx(@as); wc(@as); wg(@as); wF(@as); xeh(@as); xei(@as); xej(@as); wb(@as); xek(@as); xel(@as); xem(@as); xen(@as); xeo(@as);
 
 		}
 

@@ -10,11 +10,6 @@ namespace EvviZo
 {
     public partial class MDIParentStart : System.Windows.Forms.Form
     {
-        private static string EscapeSqlLiteral(string value)
-        {
-            return value == null ? null : value.Replace("'", "''");
-        }
-
         private void Wn()
         {
             m_mac_or_ip_addr = e.z();

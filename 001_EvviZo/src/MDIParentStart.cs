@@ -13,6 +13,7 @@ using C1.Win.C1Sizer;
 using Microsoft.VisualBasic.CompilerServices;
 using AppConst = global::w.ac;
 using SessionInfo = global::w.a;
+using MasterData = global::w.ag;
 
 namespace EvviZo
 {

@@ -92,7 +92,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
         MessageBox.Show(StringMsgWarn0038 & vbCrLf & StringMsgWarn0039, MSG_TITLE_WARNING, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
     End Sub
 
-    Private Sub set_cbbx_ps_med_type(current_med_type As String)
+    Private Sub set_cbbx_ps_med_type_items(current_med_type As String)
         Try
 
             ' Cleared first so repeated calls do not add duplicate entries.

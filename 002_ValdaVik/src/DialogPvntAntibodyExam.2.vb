@@ -12,7 +12,7 @@ Partial Public Class DialogPvntAntibodyExam
 #End Region
 
 #Region "変数定義"
-    Private hk As DataTable
+    Private hk As New DataTable
 #Region "Style"
     Private hl As C1.Win.C1FlexGrid.CellStyle
     Private hm As C1.Win.C1FlexGrid.CellStyle
@@ -21,11 +21,10 @@ Partial Public Class DialogPvntAntibodyExam
     Private hp As C1.Win.C1FlexGrid.CellStyle
     Private hq As C1.Win.C1FlexGrid.CellStyle
 #End Region
-    Private hr As Boolean
 
-    Private hs As DataTable
-    Private ht As DataTable
-    Private hu As DataTable
+    Private hs As New DataTable
+    Private ht As New DataTable
+    Private hu As New DataTable
 
 #End Region
 
@@ -141,6 +140,7 @@ Partial Public Class DialogPvntAntibodyExam
         tbx_vacchk_ryokin_no.ImeMode = Windows.Forms.ImeMode.Disable
         tbx_vacchk_ryokin_no.Text = ""
 
+        Call SetOriginalTables()
     End Sub
 
 #End Region
@@ -178,7 +178,7 @@ Partial Public Class DialogPvntAntibodyExam
                 cmd.CommandText = bat()
                 cmd.ExecuteNonQuery()
 
-                cmd.CommandText = Me.W()
+                cmd.CommandText = GetVacchkAbtstring()
                 cmd.ExecuteNonQuery()
 
                 cmd.CommandText = bau()
@@ -230,7 +230,7 @@ Partial Public Class DialogPvntAntibodyExam
         ' The selected value is both the caption text and the argument for refreshing the grids.
         Dim filter As String = cbbx_pet_kind.SelectedValue.ToString
         Me.lbl_abt_cap.Text = ABT_CAP & filter & ABT_CAP_END
-        w(filter)
+        DispAbtExaminfo(filter)
 
         ' Rows.Fixed is the index of the first data row, so the cursor is put back on the first
         ' row after the grid is refilled.

@@ -116,7 +116,7 @@ Public Class DialogPvntNekoKensaCo
                 Me.dt.Rows.Remove(delete_row)
 
                 Dim rows() As DataRow = Me.dt.Select(Nothing, seq_colname + ap.SORT_ORDER_)
-                For i = 0 To rows.Count - 1
+                For i As Integer = 0 To rows.Count - 1
                     rows(i).Item(seq_colname) = i + 1
                 Next
 
@@ -135,7 +135,7 @@ Public Class DialogPvntNekoKensaCo
 
         Dim seq_cn As String = ap.印字順
 
-        For i = c1fg.Rows.Fixed To c1fg.Rows.Count - 1
+        For i As Integer = c1fg.Rows.Fixed To c1fg.Rows.Count - 1
             c1fg(i, seq_cn) = CType(c1fg(i, seq_cn), Integer) * -1 'それぞれ、seqにマイナスを付与する
         Next
 
@@ -150,7 +150,7 @@ Public Class DialogPvntNekoKensaCo
         Dim seq_cn As String = ap.印字順
 
         'グリッドは、seqをマイナスにし、上から順番に、1から入れ直す
-        For i = c1fg.Rows.Fixed To c1fg.Rows.Count - 1
+        For i As Integer = c1fg.Rows.Fixed To c1fg.Rows.Count - 1
             Dim org_seq As Integer = CType(c1fg(i, seq_cn), Integer)
             c1fg(i, seq_cn) = 1 + i - c1fg.Rows.Fixed
             Dim dr() As DataRow = Me.dt.Select(seq_cn + ap._is_equal + CStr(org_seq))
@@ -176,6 +176,7 @@ Public Class DialogPvntNekoKensaCo
 
             Try
                 '削除
+                AddQueryParameters(sqlcmd, insert_rows, update_rows)
                 sqlcmd.CommandText = delete_query_(insert_rows)
                 If sqlcmd.CommandText <> "" Then
                     sqlcmd.ExecuteNonQuery()

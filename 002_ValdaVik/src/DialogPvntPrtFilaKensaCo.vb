@@ -262,6 +262,7 @@ Public Class DialogPvntPrtFilaKensaCo
             Try
 
                 '②マスタ削除
+                AddMasterParameters(cmd, delete_lineno_array, update_lineno_array)
                 cmd.CommandText = createMasterDelete(delete_lineno_array)
                 ' An empty statement means nothing to do for that step, so execution is skipped.
                 If cmd.CommandText <> "" Then

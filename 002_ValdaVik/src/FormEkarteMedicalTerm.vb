@@ -301,7 +301,7 @@ Public Class FormEkarteMedicalTerm
             Dim l_cateId As Integer = mysender(i, W.ap.hzd)
             mysender(i, W.ap.hzp) = cateseq
             Dim l_dispId As Integer = mysender(i, W.ap.hzj)
-            For Each r In dtCateMid.Select(String.Concat(
+            For Each r As DataRow In dtCateMid.Select(String.Concat(
                 W.ap.cag, l_dispId,
                 W.ap.caj, l_cateId))
                 r(W.ap.cai) = cateseq
@@ -366,7 +366,7 @@ Public Class FormEkarteMedicalTerm
                     W.ap.hzr), W.ap.cch)
             End If
 
-            For Each r In drs
+            For Each r As DataRow In drs
                 Dim shinId As Integer = r(W.ap.cbz)
                 Dim cateid_ As Integer = r(W.ap.cae)
                 Dim prt_cepc_seq As Integer = r(W.ap.ccd)

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[724868];
+        private static readonly object trw = new byte[734020];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -2936,12 +2936,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 583044, 32);
         }
 
-        internal static object abou()
+        internal static string abou()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 583076, 32);
         }
 
-        internal static object abov()
+        internal static string abov()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 583108, 32);
         }
@@ -3756,107 +3756,107 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588292, 32);
         }
 
-        internal static object abyb()
+        internal static string abyb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588324, 32);
         }
 
-        internal static object abyc()
+        internal static string abyc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588356, 32);
         }
 
-        internal static object abyd()
+        internal static string abyd()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588388, 32);
         }
 
-        internal static object abye()
+        internal static string abye()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588420, 32);
         }
 
-        internal static object abyf()
+        internal static string abyf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588452, 32);
         }
 
-        internal static object abyg()
+        internal static string abyg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588484, 32);
         }
 
-        internal static object abyh()
+        internal static string abyh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588516, 32);
         }
 
-        internal static object abyi()
+        internal static string abyi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588548, 32);
         }
 
-        internal static object abyj()
+        internal static string abyj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588580, 32);
         }
 
-        internal static object abyk()
+        internal static string abyk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588612, 32);
         }
 
-        internal static object abyl()
+        internal static string abyl()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588644, 32);
         }
 
-        internal static object abym()
+        internal static string abym()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588676, 32);
         }
 
-        internal static object abyn()
+        internal static string abyn()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588708, 32);
         }
 
-        internal static object abyo()
+        internal static string abyo()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588740, 32);
         }
 
-        internal static object abyp()
+        internal static string abyp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588772, 32);
         }
 
-        internal static object abyq()
+        internal static string abyq()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588804, 32);
         }
 
-        internal static object abyr()
+        internal static string abyr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588836, 32);
         }
 
-        internal static object abys()
+        internal static string abys()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588868, 32);
         }
 
-        internal static object abyt()
+        internal static string abyt()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588900, 32);
         }
 
-        internal static object abyu()
+        internal static string abyu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588932, 32);
         }
 
-        internal static object abyv()
+        internal static string abyv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 588964, 32);
         }
@@ -6896,32 +6896,32 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608388, 32);
         }
 
-        internal static object adnf()
+        internal static string adnf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608420, 32);
         }
 
-        internal static object adng()
+        internal static string adng()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608452, 32);
         }
 
-        internal static object adnh()
+        internal static string adnh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608484, 32);
         }
 
-        internal static object adni()
+        internal static string adni()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608516, 32);
         }
 
-        internal static object adnj()
+        internal static string adnj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608548, 32);
         }
 
-        internal static object adnk()
+        internal static string adnk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608580, 32);
         }
@@ -6991,7 +6991,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 608996, 32);
         }
 
-        internal static object adpj()
+        internal static string adpj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 609028, 32);
         }
@@ -10611,7 +10611,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 632164, 32);
         }
 
-        internal static object ypo()
+        internal static string ypo()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 632196, 32);
         }
@@ -10691,7 +10691,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 632676, 32);
         }
 
-        internal static object ytg()
+        internal static string ytg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 632708, 32);
         }
@@ -11541,17 +11541,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 638116, 32);
         }
 
-        internal static object aiix()
+        internal static string aiix()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 638148, 32);
         }
 
-        internal static object aiiy()
+        internal static string aiiy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 638180, 32);
         }
 
-        internal static object aijc()
+        internal static string aijc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 638212, 32);
         }
@@ -12596,12 +12596,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 644868, 32);
         }
 
-        internal static object abgm()
+        internal static string abgm()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 644900, 32);
         }
 
-        internal static object abgn()
+        internal static string abgn()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 644932, 32);
         }
@@ -12746,7 +12746,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 645828, 32);
         }
 
-        internal static object acio()
+        internal static string acio()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 645860, 32);
         }
@@ -12881,7 +12881,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646692, 32);
         }
 
-        internal static object adgn()
+        internal static string adgn()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646724, 32);
         }
@@ -12896,7 +12896,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646788, 32);
         }
 
-        internal static object adtr()
+        internal static string adtr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646820, 32);
         }
@@ -12911,42 +12911,42 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646884, 32);
         }
 
-        internal static object adtw()
+        internal static string adtw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646916, 32);
         }
 
-        internal static object adtx()
+        internal static string adtx()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646948, 32);
         }
 
-        internal static object adty()
+        internal static string adty()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 646980, 32);
         }
 
-        internal static object adtz()
+        internal static string adtz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647012, 32);
         }
 
-        internal static object adua()
+        internal static string adua()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647044, 32);
         }
 
-        internal static object adub()
+        internal static string adub()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647076, 32);
         }
 
-        internal static object aduc()
+        internal static string aduc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647108, 32);
         }
 
-        internal static object adud()
+        internal static string adud()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647140, 32);
         }
@@ -13016,12 +13016,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647556, 32);
         }
 
-        internal static object adur()
+        internal static string adur()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647588, 32);
         }
 
-        internal static object adus()
+        internal static string adus()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647620, 32);
         }
@@ -13506,7 +13506,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 650692, 32);
         }
 
-        internal static object aeic()
+        internal static string aeic()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 650724, 32);
         }
@@ -13541,7 +13541,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 650916, 32);
         }
 
-        internal static object aeio()
+        internal static string aeio()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 650948, 32);
         }
@@ -13581,7 +13581,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 651172, 32);
         }
 
-        internal static object aelk()
+        internal static string aelk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 651204, 32);
         }
@@ -13626,7 +13626,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 651460, 32);
         }
 
-        internal static object aeme()
+        internal static string aeme()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 651492, 32);
         }
@@ -13641,7 +13641,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 651556, 32);
         }
 
-        internal static object aemi()
+        internal static string aemi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 651588, 32);
         }
@@ -14076,7 +14076,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 654340, 32);
         }
 
-        internal static object afnv()
+        internal static string afnv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 654372, 32);
         }
@@ -14731,7 +14731,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 658532, 32);
         }
 
-        internal static object aghz()
+        internal static string aghz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 658564, 32);
         }
@@ -15571,7 +15571,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 663908, 32);
         }
 
-        internal static object ahax()
+        internal static string ahax()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 663940, 32);
         }
@@ -15611,7 +15611,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664164, 32);
         }
 
-        internal static object ahbi()
+        internal static string ahbi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664196, 32);
         }
@@ -15626,32 +15626,32 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664260, 32);
         }
 
-        internal static object ahbq()
+        internal static string ahbq()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664292, 32);
         }
 
-        internal static object ahbr()
+        internal static string ahbr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664324, 32);
         }
 
-        internal static object ahbs()
+        internal static string ahbs()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664356, 32);
         }
 
-        internal static object ahbt()
+        internal static string ahbt()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664388, 32);
         }
 
-        internal static object ahcc()
+        internal static string ahcc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664420, 32);
         }
 
-        internal static object ahcf()
+        internal static string ahcf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664452, 32);
         }
@@ -15716,7 +15716,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664836, 32);
         }
 
-        internal static object aher()
+        internal static string aher()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 664868, 32);
         }
@@ -15811,17 +15811,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665444, 32);
         }
 
-        internal static object ahtk()
+        internal static string ahtk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665476, 32);
         }
 
-        internal static object ahtl()
+        internal static string ahtl()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665508, 32);
         }
 
-        internal static object ahtp()
+        internal static string ahtp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665540, 32);
         }
@@ -15876,7 +15876,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665860, 32);
         }
 
-        internal static object ahyk()
+        internal static string ahyk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665892, 32);
         }
@@ -15941,7 +15941,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666276, 32);
         }
 
-        internal static object aiqi()
+        internal static string aiqi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666308, 32);
         }
@@ -15981,27 +15981,27 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666532, 32);
         }
 
-        internal static object airs()
+        internal static string airs()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666564, 32);
         }
 
-        internal static object airt()
+        internal static string airt()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666596, 32);
         }
 
-        internal static object airu()
+        internal static string airu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666628, 32);
         }
 
-        internal static object airv()
+        internal static string airv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666660, 32);
         }
 
-        internal static object airw()
+        internal static string airw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666692, 32);
         }
@@ -16011,12 +16011,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666724, 32);
         }
 
-        internal static object airy()
+        internal static string airy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666756, 32);
         }
 
-        internal static object airz()
+        internal static string airz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666788, 32);
         }
@@ -16036,7 +16036,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666884, 32);
         }
 
-        internal static object aisd()
+        internal static string aisd()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 666916, 32);
         }
@@ -16306,7 +16306,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 668612, 32);
         }
 
-        internal static object ajkq()
+        internal static string ajkq()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 668644, 32);
         }
@@ -16836,7 +16836,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 672004, 32);
         }
 
-        internal static object albw()
+        internal static string albw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 672036, 32);
         }
@@ -18376,7 +18376,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 681860, 32);
         }
 
-        internal static object alvm()
+        internal static string alvm()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 681892, 32);
         }
@@ -18391,7 +18391,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 681956, 32);
         }
 
-        internal static object alvp()
+        internal static string alvp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 681988, 32);
         }
@@ -18401,7 +18401,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 682020, 32);
         }
 
-        internal static object alvr()
+        internal static string alvr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 682052, 32);
         }
@@ -18446,7 +18446,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 682308, 32);
         }
 
-        internal static object alxl()
+        internal static string alxl()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 682340, 32);
         }
@@ -18516,7 +18516,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 682756, 32);
         }
 
-        internal static object alyh()
+        internal static string alyh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 682788, 32);
         }
@@ -19401,7 +19401,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 688420, 32);
         }
 
-        internal static object amzw()
+        internal static string amzw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 688452, 32);
         }
@@ -19451,7 +19451,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 688740, 32);
         }
 
-        internal static object anbm()
+        internal static string anbm()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 688772, 32);
         }
@@ -19626,12 +19626,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 689860, 32);
         }
 
-        internal static object anft()
+        internal static string anft()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 689892, 32);
         }
 
-        internal static object anfu()
+        internal static string anfu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 689924, 32);
         }
@@ -19746,7 +19746,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690628, 32);
         }
 
-        internal static object anja()
+        internal static string anja()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690660, 32);
         }
@@ -19756,7 +19756,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690692, 32);
         }
 
-        internal static object anjj()
+        internal static string anjj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690724, 32);
         }
@@ -19786,7 +19786,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690884, 32);
         }
 
-        internal static object ankh()
+        internal static string ankh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690916, 32);
         }
@@ -19871,22 +19871,22 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691428, 32);
         }
 
-        internal static object annu()
+        internal static string annu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691460, 32);
         }
 
-        internal static object annv()
+        internal static string annv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691492, 32);
         }
 
-        internal static object annw()
+        internal static string annw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691524, 32);
         }
 
-        internal static object annx()
+        internal static string annx()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691556, 32);
         }
@@ -19896,7 +19896,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691588, 32);
         }
 
-        internal static object anoh()
+        internal static string anoh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691620, 32);
         }
@@ -19926,7 +19926,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691780, 32);
         }
 
-        internal static object anow()
+        internal static string anow()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691812, 32);
         }
@@ -19936,7 +19936,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691844, 32);
         }
 
-        internal static object anoy()
+        internal static string anoy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 691876, 32);
         }
@@ -20071,7 +20071,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692708, 32);
         }
 
-        internal static object anqz()
+        internal static string anqz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692740, 32);
         }
@@ -20081,32 +20081,32 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692772, 32);
         }
 
-        internal static object anrb()
+        internal static string anrb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692804, 32);
         }
 
-        internal static object anrc()
+        internal static string anrc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692836, 32);
         }
 
-        internal static object anrd()
+        internal static string anrd()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692868, 32);
         }
 
-        internal static object anre()
+        internal static string anre()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692900, 32);
         }
 
-        internal static object anrf()
+        internal static string anrf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692932, 32);
         }
 
-        internal static object anrg()
+        internal static string anrg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 692964, 32);
         }
@@ -20746,7 +20746,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697028, 32);
         }
 
-        internal static object anyf()
+        internal static string anyf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697060, 32);
         }
@@ -20881,12 +20881,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697892, 32);
         }
 
-        internal static object aobf()
+        internal static string aobf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697924, 32);
         }
 
-        internal static object aobg()
+        internal static string aobg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697956, 32);
         }
@@ -20896,7 +20896,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697988, 32);
         }
 
-        internal static object aocb()
+        internal static string aocb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 698020, 32);
         }
@@ -20911,7 +20911,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 698084, 32);
         }
 
-        internal static object aocf()
+        internal static string aocf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 698116, 32);
         }
@@ -20936,12 +20936,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 698244, 32);
         }
 
-        internal static object aoco()
+        internal static string aoco()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 698276, 32);
         }
 
-        internal static object aocp()
+        internal static string aocp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 698308, 32);
         }
@@ -21146,47 +21146,47 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699588, 32);
         }
 
-        internal static object aohu()
+        internal static string aohu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699620, 32);
         }
 
-        internal static object aohv()
+        internal static string aohv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699652, 32);
         }
 
-        internal static object aohw()
+        internal static string aohw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699684, 32);
         }
 
-        internal static object aohx()
+        internal static string aohx()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699716, 32);
         }
 
-        internal static object aohy()
+        internal static string aohy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699748, 32);
         }
 
-        internal static object aohz()
+        internal static string aohz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699780, 32);
         }
 
-        internal static object aoib()
+        internal static string aoib()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699812, 32);
         }
 
-        internal static object aoic()
+        internal static string aoic()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699844, 32);
         }
 
-        internal static object aoid()
+        internal static string aoid()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699876, 32);
         }
@@ -21196,17 +21196,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699908, 32);
         }
 
-        internal static object aoif()
+        internal static string aoif()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699940, 32);
         }
 
-        internal static object aoig()
+        internal static string aoig()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 699972, 32);
         }
 
-        internal static object aoih()
+        internal static string aoih()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700004, 32);
         }
@@ -21271,7 +21271,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700388, 32);
         }
 
-        internal static object aoov()
+        internal static string aoov()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700420, 32);
         }
@@ -21281,17 +21281,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700452, 32);
         }
 
-        internal static object aopi()
+        internal static string aopi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700484, 32);
         }
 
-        internal static object aopj()
+        internal static string aopj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700516, 32);
         }
 
-        internal static object aopk()
+        internal static string aopk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 700548, 32);
         }
@@ -22521,42 +22521,42 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708388, 32);
         }
 
-        internal static object asyw()
+        internal static string asyw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708420, 32);
         }
 
-        internal static object asyx()
+        internal static string asyx()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708452, 32);
         }
 
-        internal static object asyy()
+        internal static string asyy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708484, 32);
         }
 
-        internal static object asyz()
+        internal static string asyz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708516, 32);
         }
 
-        internal static object asza()
+        internal static string asza()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708548, 32);
         }
 
-        internal static object aszb()
+        internal static string aszb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708580, 32);
         }
 
-        internal static object aszc()
+        internal static string aszc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708612, 32);
         }
 
-        internal static object aszd()
+        internal static string aszd()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 708644, 32);
         }
@@ -22926,12 +22926,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 710980, 32);
         }
 
-        internal static object awjy()
+        internal static string awjy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 711012, 32);
         }
 
-        internal static object awjz()
+        internal static string awjz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 711044, 32);
         }
@@ -24436,12 +24436,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720644, 32);
         }
 
-        internal static object ykj()
+        internal static string ykj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720676, 32);
         }
 
-        internal static object ykk()
+        internal static string ykk()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720708, 32);
         }
@@ -24451,7 +24451,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720740, 32);
         }
 
-        internal static object ykr()
+        internal static string ykr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720772, 32);
         }
@@ -24461,7 +24461,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720804, 32);
         }
 
-        internal static object ykv()
+        internal static string ykv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720836, 32);
         }
@@ -24476,22 +24476,22 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720900, 32);
         }
 
-        internal static object yla()
+        internal static string yla()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720932, 32);
         }
 
-        internal static object ylb()
+        internal static string ylb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720964, 32);
         }
 
-        internal static object ylc()
+        internal static string ylc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 720996, 32);
         }
 
-        internal static object ylf()
+        internal static string ylf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721028, 32);
         }
@@ -24541,32 +24541,32 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721316, 32);
         }
 
-        internal static object ylr()
+        internal static string ylr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721348, 32);
         }
 
-        internal static object yls()
+        internal static string yls()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721380, 32);
         }
 
-        internal static object ylt()
+        internal static string ylt()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721412, 32);
         }
 
-        internal static object ylu()
+        internal static string ylu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721444, 32);
         }
 
-        internal static object ylv()
+        internal static string ylv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721476, 32);
         }
 
-        internal static object ylw()
+        internal static string ylw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721508, 32);
         }
@@ -24586,7 +24586,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721604, 32);
         }
 
-        internal static object ymb()
+        internal static string ymb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 721636, 32);
         }
@@ -24661,22 +24661,22 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 722084, 32);
         }
 
-        internal static object ynt()
+        internal static string ynt()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 722116, 32);
         }
 
-        internal static object ynu()
+        internal static string ynu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 722148, 32);
         }
 
-        internal static object ynv()
+        internal static string ynv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 722180, 32);
         }
 
-        internal static object ynw()
+        internal static string ynw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 722212, 32);
         }
@@ -24926,42 +24926,42 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723780, 32);
         }
 
-        internal static object yyy()
+        internal static string yyy()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723812, 32);
         }
 
-        internal static object yyz()
+        internal static string yyz()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723844, 32);
         }
 
-        internal static object yza()
+        internal static string yza()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723876, 32);
         }
 
-        internal static object yzb()
+        internal static string yzb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723908, 32);
         }
 
-        internal static object yzc()
+        internal static string yzc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723940, 32);
         }
 
-        internal static object yzf()
+        internal static string yzf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 723972, 32);
         }
 
-        internal static object yzg()
+        internal static string yzg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 724004, 32);
         }
 
-        internal static object yzh()
+        internal static string yzh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 724036, 32);
         }
@@ -25089,6 +25089,1436 @@ namespace g
         internal static object zzm()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 724836, 32);
+        }
+
+        internal static object goaa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 724868, 32);
+        }
+
+        internal static object goab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 724900, 32);
+        }
+
+        internal static object goac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 724932, 32);
+        }
+
+        internal static object goad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 724964, 32);
+        }
+
+        internal static object goae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 724996, 32);
+        }
+
+        internal static object goaf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725028, 32);
+        }
+
+        internal static object goag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725060, 32);
+        }
+
+        internal static object goah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725092, 32);
+        }
+
+        internal static object goai()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725124, 32);
+        }
+
+        internal static object goaj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725156, 32);
+        }
+
+        internal static object goak()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725188, 32);
+        }
+
+        internal static object goal()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725220, 32);
+        }
+
+        internal static object goam()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725252, 32);
+        }
+
+        internal static object goba()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725284, 32);
+        }
+
+        internal static object gobb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725316, 32);
+        }
+
+        internal static object gobc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725348, 32);
+        }
+
+        internal static object gobd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725380, 32);
+        }
+
+        internal static object gobe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725412, 32);
+        }
+
+        internal static object gobf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725444, 32);
+        }
+
+        internal static object gobg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725476, 32);
+        }
+
+        internal static object gobh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725508, 32);
+        }
+
+        internal static object gobi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725540, 32);
+        }
+
+        internal static object gobj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725572, 32);
+        }
+
+        internal static object gobk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725604, 32);
+        }
+
+        internal static object gobl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725636, 32);
+        }
+
+        internal static object gobm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725668, 32);
+        }
+
+        internal static object gobn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725700, 32);
+        }
+
+        internal static object gobo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725732, 32);
+        }
+
+        internal static object gobp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725764, 32);
+        }
+
+        internal static object gobq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725796, 32);
+        }
+
+        internal static object gobr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725828, 32);
+        }
+
+        internal static object gobs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725860, 32);
+        }
+
+        internal static object gobt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725892, 32);
+        }
+
+        internal static object gobu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725924, 32);
+        }
+
+        internal static object gobv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725956, 32);
+        }
+
+        internal static object gobw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 725988, 32);
+        }
+
+        internal static object gobx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726020, 32);
+        }
+
+        internal static object goca()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726052, 32);
+        }
+
+        internal static object gocb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726084, 32);
+        }
+
+        internal static object gocc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726116, 32);
+        }
+
+        internal static object gocd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726148, 32);
+        }
+
+        internal static object PointFormat()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726180, 32);
+        }
+
+        internal static string aawj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726212, 32);
+        }
+
+        internal static string aaye()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726244, 32);
+        }
+
+        internal static string aiiw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726276, 32);
+        }
+
+        internal static object atoc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726308, 32);
+        }
+
+        internal static string atod()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726340, 32);
+        }
+
+        internal static string atoe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726372, 32);
+        }
+
+        internal static string atoh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726404, 32);
+        }
+
+        internal static object atoi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726436, 32);
+        }
+
+        internal static object atoj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726468, 32);
+        }
+
+        internal static string atok()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726500, 32);
+        }
+
+        internal static string atol()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726532, 32);
+        }
+
+        internal static string atom()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726564, 32);
+        }
+
+        internal static object aton()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726596, 32);
+        }
+
+        internal static string atou()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726628, 32);
+        }
+
+        internal static string atov()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726660, 32);
+        }
+
+        internal static object atow()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726692, 32);
+        }
+
+        internal static object atox()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726724, 32);
+        }
+
+        internal static string atoy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726756, 32);
+        }
+
+        internal static object aupk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726788, 32);
+        }
+
+        internal static object aupl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726820, 32);
+        }
+
+        internal static object aupm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726852, 32);
+        }
+
+        internal static object aupn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726884, 32);
+        }
+
+        internal static object aupo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726916, 32);
+        }
+
+        internal static object goan()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726948, 32);
+        }
+
+        internal static object gzqa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726980, 32);
+        }
+
+        internal static object gzqb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727012, 32);
+        }
+
+        internal static object gzqc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727044, 32);
+        }
+
+        internal static object gzqd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727076, 32);
+        }
+
+        internal static object gzqe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727108, 32);
+        }
+
+        internal static object ahiq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727140, 32);
+        }
+
+        internal static object ahjr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727172, 32);
+        }
+
+        internal static object ajkc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727204, 32);
+        }
+
+        internal static object alze()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727236, 32);
+        }
+
+        internal static object alzp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727268, 32);
+        }
+
+        internal static object alzq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727300, 32);
+        }
+
+        internal static object alzr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727332, 32);
+        }
+
+        internal static object alzs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727364, 32);
+        }
+
+        internal static object amac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727396, 32);
+        }
+
+        internal static object amae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727428, 32);
+        }
+
+        internal static object amag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727460, 32);
+        }
+
+        internal static object amlv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727492, 32);
+        }
+
+        internal static object anap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727524, 32);
+        }
+
+        internal static object angm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727556, 32);
+        }
+
+        internal static object angn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727588, 32);
+        }
+
+        internal static object ango()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727620, 32);
+        }
+
+        internal static object angp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727652, 32);
+        }
+
+        internal static object angr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727684, 32);
+        }
+
+        internal static object angs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727716, 32);
+        }
+
+        internal static object angt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727748, 32);
+        }
+
+        internal static object angw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727780, 32);
+        }
+
+        internal static object anha()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727812, 32);
+        }
+
+        internal static object anhb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727844, 32);
+        }
+
+        internal static object anhe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727876, 32);
+        }
+
+        internal static object anhf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727908, 32);
+        }
+
+        internal static object anhg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727940, 32);
+        }
+
+        internal static object anjt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 727972, 32);
+        }
+
+        internal static object ankx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728004, 32);
+        }
+
+        internal static object anky()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728036, 32);
+        }
+
+        internal static object ankz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728068, 32);
+        }
+
+        internal static object anla()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728100, 32);
+        }
+
+        internal static object anlb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728132, 32);
+        }
+
+        internal static object anlc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728164, 32);
+        }
+
+        internal static object anld()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728196, 32);
+        }
+
+        internal static object anle()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728228, 32);
+        }
+
+        internal static object anlf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728260, 32);
+        }
+
+        internal static object anlg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728292, 32);
+        }
+
+        internal static object anlh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728324, 32);
+        }
+
+        internal static object anli()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728356, 32);
+        }
+
+        internal static object anlj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728388, 32);
+        }
+
+        internal static object anlv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728420, 32);
+        }
+
+        internal static object anlx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728452, 32);
+        }
+
+        internal static object anly()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728484, 32);
+        }
+
+        internal static object anlz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728516, 32);
+        }
+
+        internal static object anme()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728548, 32);
+        }
+
+        internal static object anmg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728580, 32);
+        }
+
+        internal static object anmh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728612, 32);
+        }
+
+        internal static object anmi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728644, 32);
+        }
+
+        internal static object anmj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728676, 32);
+        }
+
+        internal static object anmk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728708, 32);
+        }
+
+        internal static object anml()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728740, 32);
+        }
+
+        internal static object anmm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728772, 32);
+        }
+
+        internal static object anmn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728804, 32);
+        }
+
+        internal static object anmo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728836, 32);
+        }
+
+        internal static object anmp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728868, 32);
+        }
+
+        internal static object anmq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728900, 32);
+        }
+
+        internal static object anmr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728932, 32);
+        }
+
+        internal static object anms()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728964, 32);
+        }
+
+        internal static object anmt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 728996, 32);
+        }
+
+        internal static object anmu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729028, 32);
+        }
+
+        internal static object anmv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729060, 32);
+        }
+
+        internal static object anmw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729092, 32);
+        }
+
+        internal static object anmx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729124, 32);
+        }
+
+        internal static object anob()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729156, 32);
+        }
+
+        internal static object anom()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729188, 32);
+        }
+
+        internal static object anqc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729220, 32);
+        }
+
+        internal static object anqe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729252, 32);
+        }
+
+        internal static object anqf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729284, 32);
+        }
+
+        internal static object anqh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729316, 32);
+        }
+
+        internal static object anqi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729348, 32);
+        }
+
+        internal static object anqk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729380, 32);
+        }
+
+        internal static object anql()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729412, 32);
+        }
+
+        internal static object anqm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729444, 32);
+        }
+
+        internal static object anqo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729476, 32);
+        }
+
+        internal static object anus()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729508, 32);
+        }
+
+        internal static object anuv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729540, 32);
+        }
+
+        internal static object anuw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729572, 32);
+        }
+
+        internal static object anuz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729604, 32);
+        }
+
+        internal static object anva()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729636, 32);
+        }
+
+        internal static object anvb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729668, 32);
+        }
+
+        internal static object anvm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729700, 32);
+        }
+
+        internal static object anvn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729732, 32);
+        }
+
+        internal static object anvo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729764, 32);
+        }
+
+        internal static object anvp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729796, 32);
+        }
+
+        internal static object anvq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729828, 32);
+        }
+
+        internal static object anvr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729860, 32);
+        }
+
+        internal static object anvs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729892, 32);
+        }
+
+        internal static object anyg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729924, 32);
+        }
+
+        internal static object aocs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729956, 32);
+        }
+
+        internal static object aoct()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 729988, 32);
+        }
+
+        internal static object aocu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730020, 32);
+        }
+
+        internal static object aocv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730052, 32);
+        }
+
+        internal static object aocw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730084, 32);
+        }
+
+        internal static object aocx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730116, 32);
+        }
+
+        internal static object aocy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730148, 32);
+        }
+
+        internal static object aocz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730180, 32);
+        }
+
+        internal static object aoda()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730212, 32);
+        }
+
+        internal static object aodb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730244, 32);
+        }
+
+        internal static object aodc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730276, 32);
+        }
+
+        internal static object aodd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730308, 32);
+        }
+
+        internal static object aodf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730340, 32);
+        }
+
+        internal static object aodw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730372, 32);
+        }
+
+        internal static object aodx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730404, 32);
+        }
+
+        internal static object aody()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730436, 32);
+        }
+
+        internal static object aodz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730468, 32);
+        }
+
+        internal static object aoea()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730500, 32);
+        }
+
+        internal static object aoeb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730532, 32);
+        }
+
+        internal static object aoec()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730564, 32);
+        }
+
+        internal static object aoed()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730596, 32);
+        }
+
+        internal static object aoee()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730628, 32);
+        }
+
+        internal static object aoef()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730660, 32);
+        }
+
+        internal static object aoeg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730692, 32);
+        }
+
+        internal static object aoeh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730724, 32);
+        }
+
+        internal static object aoek()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730756, 32);
+        }
+
+        internal static object aoel()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730788, 32);
+        }
+
+        internal static object aoem()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730820, 32);
+        }
+
+        internal static object aoen()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730852, 32);
+        }
+
+        internal static object aoeo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730884, 32);
+        }
+
+        internal static object aopl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730916, 32);
+        }
+
+        internal static object aopm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730948, 32);
+        }
+
+        internal static object aopn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 730980, 32);
+        }
+
+        internal static object aopo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731012, 32);
+        }
+
+        internal static object aopp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731044, 32);
+        }
+
+        internal static object aopq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731076, 32);
+        }
+
+        internal static object aopr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731108, 32);
+        }
+
+        internal static object aops()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731140, 32);
+        }
+
+        internal static object aopt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731172, 32);
+        }
+
+        internal static object aopu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731204, 32);
+        }
+
+        internal static object aopv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731236, 32);
+        }
+
+        internal static object aopw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731268, 32);
+        }
+
+        internal static object aopx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731300, 32);
+        }
+
+        internal static object aopy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731332, 32);
+        }
+
+        internal static object aopz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731364, 32);
+        }
+
+        internal static object apdn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731396, 32);
+        }
+
+        internal static object apdo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731428, 32);
+        }
+
+        internal static object apds()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731460, 32);
+        }
+
+        internal static object apdt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731492, 32);
+        }
+
+        internal static object apdu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731524, 32);
+        }
+
+        internal static object apdv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731556, 32);
+        }
+
+        internal static object aper()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731588, 32);
+        }
+
+        internal static object apes()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731620, 32);
+        }
+
+        internal static object apfa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731652, 32);
+        }
+
+        internal static object apfb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731684, 32);
+        }
+
+        internal static object apfc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731716, 32);
+        }
+
+        internal static object apfy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731748, 32);
+        }
+
+        internal static object apfz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731780, 32);
+        }
+
+        internal static object apgc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731812, 32);
+        }
+
+        internal static object apgd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731844, 32);
+        }
+
+        internal static object apge()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731876, 32);
+        }
+
+        internal static object apgf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731908, 32);
+        }
+
+        internal static object apgg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731940, 32);
+        }
+
+        internal static object apgh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 731972, 32);
+        }
+
+        internal static object apgi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732004, 32);
+        }
+
+        internal static object apgj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732036, 32);
+        }
+
+        internal static object apgk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732068, 32);
+        }
+
+        internal static object apgl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732100, 32);
+        }
+
+        internal static object apgm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732132, 32);
+        }
+
+        internal static object apgs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732164, 32);
+        }
+
+        internal static object apgt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732196, 32);
+        }
+
+        internal static object apgu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732228, 32);
+        }
+
+        internal static object apgv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732260, 32);
+        }
+
+        internal static object apgw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732292, 32);
+        }
+
+        internal static object apgx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732324, 32);
+        }
+
+        internal static object apgy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732356, 32);
+        }
+
+        internal static object apgz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732388, 32);
+        }
+
+        internal static object apha()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732420, 32);
+        }
+
+        internal static object aphb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732452, 32);
+        }
+
+        internal static object aphc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732484, 32);
+        }
+
+        internal static object aphh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732516, 32);
+        }
+
+        internal static object aphi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732548, 32);
+        }
+
+        internal static object aphj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732580, 32);
+        }
+
+        internal static object aphk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732612, 32);
+        }
+
+        internal static object aphl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732644, 32);
+        }
+
+        internal static object aphm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732676, 32);
+        }
+
+        internal static object aphn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732708, 32);
+        }
+
+        internal static object apho()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732740, 32);
+        }
+
+        internal static object aphp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732772, 32);
+        }
+
+        internal static object aphq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732804, 32);
+        }
+
+        internal static object aphr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732836, 32);
+        }
+
+        internal static object aphs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732868, 32);
+        }
+
+        internal static object apht()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732900, 32);
+        }
+
+        internal static object aphu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732932, 32);
+        }
+
+        internal static object aphv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732964, 32);
+        }
+
+        internal static object aphw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 732996, 32);
+        }
+
+        internal static object aphx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733028, 32);
+        }
+
+        internal static object aphy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733060, 32);
+        }
+
+        internal static object aphz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733092, 32);
+        }
+
+        internal static object apia()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733124, 32);
+        }
+
+        internal static object apib()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733156, 32);
+        }
+
+        internal static object apic()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733188, 32);
+        }
+
+        internal static object apid()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733220, 32);
+        }
+
+        internal static object apie()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733252, 32);
+        }
+
+        internal static object apif()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733284, 32);
+        }
+
+        internal static object apig()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733316, 32);
+        }
+
+        internal static object apih()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733348, 32);
+        }
+
+        internal static object apii()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733380, 32);
+        }
+
+        internal static object apij()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733412, 32);
+        }
+
+        internal static object apik()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733444, 32);
+        }
+
+        internal static object apil()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733476, 32);
+        }
+
+        internal static object apim()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733508, 32);
+        }
+
+        internal static object apin()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733540, 32);
+        }
+
+        internal static object apio()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733572, 32);
+        }
+
+        internal static object apip()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733604, 32);
+        }
+
+        internal static object apiq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733636, 32);
+        }
+
+        internal static object apir()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733668, 32);
+        }
+
+        internal static object apis()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733700, 32);
+        }
+
+        internal static object apit()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733732, 32);
+        }
+
+        internal static object apiu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733764, 32);
+        }
+
+        internal static object apiv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733796, 32);
+        }
+
+        internal static object yot()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733828, 32);
+        }
+
+        internal static object yow()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733860, 32);
+        }
+
+        internal static object yvs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733892, 32);
+        }
+
+        internal static object yxs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733924, 32);
+        }
+
+        internal static object goce()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733956, 32);
+        }
+
+        internal static object gocf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 733988, 32);
         }
     }
 }

@@ -29,7 +29,7 @@ namespace w
 
 		private static string rqh = Conversions.ToString(kk.bzii());
 
-		private static string rqi = Conversions.ToString(kk.bzij());
+		internal static string rqi = Conversions.ToString(kk.bzij());
 
 		private static string rpc = Conversions.ToString(kk.bzik());
 

@@ -79,6 +79,288 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property AbtEdit_msg_err_openform() As String
+            Get
+                Return ResourceManager.GetString("AbtEdit_msg_err_openform", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ABT_CAP() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ABT_CAP", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ABT_CAP_END() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ABT_CAP_END", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ABT_VACCHK_CAP() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ABT_VACCHK_CAP", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_APP_CAPTION() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_APP_CAPTION", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_APP_TITLE() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_APP_TITLE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_APP_UPDATE() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_APP_UPDATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_APP_UPDATE_ERR() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_APP_UPDATE_ERR", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_CANCEL_CONFIRM() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_CANCEL_CONFIRM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Abt_Name() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Abt_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_DefaultValue() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_DefaultValue", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_ExamCode() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_ExamCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_ExamId() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_ExamId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_ExmId() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_ExmId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_HanteiFlag1() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_HanteiFlag1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_HanteiFlag2() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_HanteiFlag2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Item_Name() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Item_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_ItemKndcd() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_ItemKndcd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_KensaTypeCd() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_KensaTypeCd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_LineNo() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_LineNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Master_Name() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Master_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Mastervactype() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Mastervactype", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Meter_Age() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Meter_Age", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_MeterAge() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_MeterAge", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Num() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Num", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Pet_Kind_CD() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Pet_Kind_CD", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Result() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Result", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_RyokinNo() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_RyokinNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_SortNo() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_SortNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_StatusChk() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_StatusChk", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Vacchk_Result() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Vacchk_Result", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_VacchkId() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_VacchkId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Value1() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Value1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ColName_Value2() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ColName_Value2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_DispError() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_DispError", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_DispRegistError() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_DispRegistError", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtExam_ERR_MSG() As String
+            Get
+                Return ResourceManager.GetString("AbtExam_ERR_MSG", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtMasterInfo_name() As String
+            Get
+                Return ResourceManager.GetString("AbtMasterInfo_name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtResult_high() As String
+            Get
+                Return ResourceManager.GetString("AbtResult_high", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtResult_lowhigh() As String
+            Get
+                Return ResourceManager.GetString("AbtResult_lowhigh", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtResult_midlimit() As String
+            Get
+                Return ResourceManager.GetString("AbtResult_midlimit", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtUnitEntryDataTable_color() As String
+            Get
+                Return ResourceManager.GetString("AbtUnitEntryDataTable_color", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtUnitEntryDataTable_comment() As String
+            Get
+                Return ResourceManager.GetString("AbtUnitEntryDataTable_comment", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtUnitEntryDataTable_lowjudge() As String
+            Get
+                Return ResourceManager.GetString("AbtUnitEntryDataTable_lowjudge", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtUnitEntryDataTable_result() As String
+            Get
+                Return ResourceManager.GetString("AbtUnitEntryDataTable_result", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtUnitEntryDataTable_val_high() As String
+            Get
+                Return ResourceManager.GetString("AbtUnitEntryDataTable_val_high", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AbtUnitEntryDataTable_val_low() As String
+            Get
+                Return ResourceManager.GetString("AbtUnitEntryDataTable_val_low", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property aCLINIC_DC() As String
             Get
                 Return ResourceManager.GetString("aCLINIC_DC", resourceCulture)
@@ -166,6 +448,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property ATTENTION_CMN_TOUROKU() As String
             Get
                 Return ResourceManager.GetString("ATTENTION_CMN_TOUROKU", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property AttentionCapital() As String
+            Get
+                Return ResourceManager.GetString("AttentionCapital", resourceCulture)
             End Get
         End Property
 
@@ -1387,6 +1675,24 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property btn_close_Font() As String
+            Get
+                Return ResourceManager.GetString("btn_close_Font", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_close_Name() As String
+            Get
+                Return ResourceManager.GetString("btn_close_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_close_Text() As String
+            Get
+                Return ResourceManager.GetString("btn_close_Text", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property btn_delete() As String
             Get
                 Return ResourceManager.GetString("btn_delete", resourceCulture)
@@ -1438,6 +1744,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property btn_dietary_edit_Name() As String
             Get
                 Return ResourceManager.GetString("btn_dietary_edit_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_disp_noset() As String
+            Get
+                Return ResourceManager.GetString("btn_disp_noset", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_disp_set() As String
+            Get
+                Return ResourceManager.GetString("btn_disp_set", resourceCulture)
             End Get
         End Property
 
@@ -1543,6 +1861,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property btn_lock_menu_Name() As String
+            Get
+                Return ResourceManager.GetString("btn_lock_menu_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_lock_menu_Text() As String
+            Get
+                Return ResourceManager.GetString("btn_lock_menu_Text", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property BTN_NAME_EDIT() As String
             Get
                 Return ResourceManager.GetString("BTN_NAME_EDIT", resourceCulture)
@@ -1570,6 +1900,30 @@ Namespace Global.W
         Friend Shared ReadOnly Property btn_ok_Name() As String
             Get
                 Return ResourceManager.GetString("btn_ok_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_pw_Name() As String
+            Get
+                Return ResourceManager.GetString("btn_pw_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_pw_Text() As String
+            Get
+                Return ResourceManager.GetString("btn_pw_Text", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_regi_edit() As String
+            Get
+                Return ResourceManager.GetString("btn_regi_edit", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property btn_regi_new() As String
+            Get
+                Return ResourceManager.GetString("btn_regi_new", resourceCulture)
             End Get
         End Property
 
@@ -1927,6 +2281,24 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property CancelSubmit() As String
+            Get
+                Return ResourceManager.GetString("CancelSubmit", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property cannot_choose() As String
+            Get
+                Return ResourceManager.GetString("cannot_choose", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property cannot_save_db() As String
+            Get
+                Return ResourceManager.GetString("cannot_save_db", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property CAP_1() As String
             Get
                 Return ResourceManager.GetString("CAP_1", resourceCulture)
@@ -2011,6 +2383,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property cashdrawer() As String
+            Get
+                Return ResourceManager.GetString("cashdrawer", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property CAT_A_HIGH() As String
             Get
                 Return ResourceManager.GetString("CAT_A_HIGH", resourceCulture)
@@ -2074,6 +2452,54 @@ Namespace Global.W
         Friend Shared ReadOnly Property caw() As String
             Get
                 Return ResourceManager.GetString("caw", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbDellCol() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbDellCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbIdCol() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbIdCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbInsertFilter() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbInsertFilter", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbO() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbScolName() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbScolName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbTCol() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbTCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbTplCol() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbTplCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CBnrItbTWhere() As String
+            Get
+                Return ResourceManager.GetString("CBnrItbTWhere", resourceCulture)
             End Get
         End Property
 
@@ -2197,9 +2623,33 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property CGridNameCol() As String
+            Get
+                Return ResourceManager.GetString("CGridNameCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CGridTplCol() As String
+            Get
+                Return ResourceManager.GetString("CGridTplCol", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property CHECK_MITEKI_NO() As String
             Get
                 Return ResourceManager.GetString("CHECK_MITEKI_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CheckDeleteSelection() As String
+            Get
+                Return ResourceManager.GetString("CheckDeleteSelection", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CheckSelection() As String
+            Get
+                Return ResourceManager.GetString("CheckSelection", resourceCulture)
             End Get
         End Property
 
@@ -2899,9 +3349,21 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property codename() As String
+            Get
+                Return ResourceManager.GetString("codename", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property codeToBrowse() As String
             Get
                 Return ResourceManager.GetString("codeToBrowse", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property col_analyzing() As String
+            Get
+                Return ResourceManager.GetString("col_analyzing", resourceCulture)
             End Get
         End Property
 
@@ -2932,6 +3394,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property COL_CO_SYO() As String
             Get
                 Return ResourceManager.GetString("COL_CO_SYO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property col_csvtoriconv() As String
+            Get
+                Return ResourceManager.GetString("col_csvtoriconv", resourceCulture)
             End Get
         End Property
 
@@ -3043,6 +3511,36 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property col_nyukinprint() As String
+            Get
+                Return ResourceManager.GetString("col_nyukinprint", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property col_salesprint() As String
+            Get
+                Return ResourceManager.GetString("col_salesprint", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property col_shireprint() As String
+            Get
+                Return ResourceManager.GetString("col_shireprint", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property col_syukkinprint() As String
+            Get
+                Return ResourceManager.GetString("col_syukkinprint", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property col_UpDate() As String
+            Get
+                Return ResourceManager.GetString("col_UpDate", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property ColAddress() As String
             Get
                 Return ResourceManager.GetString("ColAddress", resourceCulture)
@@ -3118,6 +3616,24 @@ Namespace Global.W
         Friend Shared ReadOnly Property Column_Name_InquiryTitle() As String
             Get
                 Return ResourceManager.GetString("Column_Name_InquiryTitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property COLUMNNAME_PS_GEN_NAME() As String
+            Get
+                Return ResourceManager.GetString("COLUMNNAME_PS_GEN_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property COLUMNNAME_RYOKIN_MED_TYPE() As String
+            Get
+                Return ResourceManager.GetString("COLUMNNAME_RYOKIN_MED_TYPE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property COLUMNNAME_RYOKIN_MED_TYPE_GRP() As String
+            Get
+                Return ResourceManager.GetString("COLUMNNAME_RYOKIN_MED_TYPE_GRP", resourceCulture)
             End Get
         End Property
 
@@ -3208,6 +3724,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property comfirm() As String
             Get
                 Return ResourceManager.GetString("comfirm", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Comma() As String
+            Get
+                Return ResourceManager.GetString("Comma", resourceCulture)
             End Get
         End Property
 
@@ -3331,6 +3853,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property confirm_save() As String
+            Get
+                Return ResourceManager.GetString("confirm_save", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property confirm_save_title() As String
+            Get
+                Return ResourceManager.GetString("confirm_save_title", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property confirm_upd() As String
             Get
                 Return ResourceManager.GetString("confirm_upd", resourceCulture)
@@ -3343,6 +3877,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property ConfirmDelete() As String
+            Get
+                Return ResourceManager.GetString("ConfirmDelete", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property ConfirmUpdate() As String
             Get
                 Return ResourceManager.GetString("ConfirmUpdate", resourceCulture)
@@ -3352,6 +3892,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property CONJ_OR() As String
             Get
                 Return ResourceManager.GetString("CONJ_OR", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CONS_FORM_TITLE_POSTFIX_ADD() As String
+            Get
+                Return ResourceManager.GetString("CONS_FORM_TITLE_POSTFIX_ADD", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CONS_FORM_TITLE_POSTFIX_EDIT() As String
+            Get
+                Return ResourceManager.GetString("CONS_FORM_TITLE_POSTFIX_EDIT", resourceCulture)
             End Get
         End Property
 
@@ -4201,6 +4753,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property DbInfo_GroupDbName() As String
+            Get
+                Return ResourceManager.GetString("DbInfo_GroupDbName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DbInfo_MedTypeDbName() As String
+            Get
+                Return ResourceManager.GetString("DbInfo_MedTypeDbName", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property dbp() As String
             Get
                 Return ResourceManager.GetString("dbp", resourceCulture)
@@ -4432,6 +4996,42 @@ Namespace Global.W
         Friend Shared ReadOnly Property deleteComplete() As String
             Get
                 Return ResourceManager.GetString("deleteComplete", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DeleteCompleted() As String
+            Get
+                Return ResourceManager.GetString("DeleteCompleted", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DeleteFrom() As String
+            Get
+                Return ResourceManager.GetString("DeleteFrom", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DeletePane1() As String
+            Get
+                Return ResourceManager.GetString("DeletePane1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DeletePane2() As String
+            Get
+                Return ResourceManager.GetString("DeletePane2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DemagedData() As String
+            Get
+                Return ResourceManager.GetString("DemagedData", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DEVICE_MANAGER() As String
+            Get
+                Return ResourceManager.GetString("DEVICE_MANAGER", resourceCulture)
             End Get
         End Property
 
@@ -4678,6 +5278,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property display_subtitle() As String
             Get
                 Return ResourceManager.GetString("display_subtitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DivGroup_Code() As String
+            Get
+                Return ResourceManager.GetString("DivGroup_Code", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property DivGroup_Name() As String
+            Get
+                Return ResourceManager.GetString("DivGroup_Name", resourceCulture)
             End Get
         End Property
 
@@ -5953,6 +6565,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property EditTargetSelectionMessage() As String
+            Get
+                Return ResourceManager.GetString("EditTargetSelectionMessage", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property edj() As String
             Get
                 Return ResourceManager.GetString("edj", resourceCulture)
@@ -6715,9 +7333,141 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property EkPsCommitConfirm() As String
+            Get
+                Return ResourceManager.GetString("EkPsCommitConfirm", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFile_y_dsgmcd() As String
+            Get
+                Return ResourceManager.GetString("EkPsFile_y_dsgmcd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFile_y_kmcd() As String
+            Get
+                Return ResourceManager.GetString("EkPsFile_y_kmcd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFile_y_sdate1() As String
+            Get
+                Return ResourceManager.GetString("EkPsFile_y_sdate1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFile_y_sdate2() As String
+            Get
+                Return ResourceManager.GetString("EkPsFile_y_sdate2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFile_y_sdate3() As String
+            Get
+                Return ResourceManager.GetString("EkPsFile_y_sdate3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFile_y_sdate4() As String
+            Get
+                Return ResourceManager.GetString("EkPsFile_y_sdate4", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText1() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText10() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText10", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText11() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText11", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText12() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText12", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText2() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText3() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText4() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText4", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText5() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText5", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText6() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText6", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText7() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText7", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText8() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText8", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsFileText9() As String
+            Get
+                Return ResourceManager.GetString("EkPsFileText9", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsSaveError() As String
+            Get
+                Return ResourceManager.GetString("EkPsSaveError", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EkPsSaveTempConfirm() As String
+            Get
+                Return ResourceManager.GetString("EkPsSaveTempConfirm", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property enb() As String
             Get
                 Return ResourceManager.GetString("enb", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EnvironmentName() As String
+            Get
+                Return ResourceManager.GetString("EnvironmentName", resourceCulture)
             End Get
         End Property
 
@@ -7213,6 +7963,66 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property ExaminfoData_DataCancel() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoData_DataCancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoData_DataExecute() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoData_DataExecute", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoData_DataNothing() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoData_DataNothing", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoData_DataSeparator() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoData_DataSeparator", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoData_DataZero() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoData_DataZero", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoIstr_Istr() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoIstr_Istr", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoMark_Negative() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoMark_Negative", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoMark_Positive() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoMark_Positive", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoMark_Positive2() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoMark_Positive2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ExaminfoMark_Unit() As String
+            Get
+                Return ResourceManager.GetString("ExaminfoMark_Unit", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property exb() As String
             Get
                 Return ResourceManager.GetString("exb", resourceCulture)
@@ -7564,6 +8374,24 @@ Namespace Global.W
         Friend Shared ReadOnly Property F12() As String
             Get
                 Return ResourceManager.GetString("F12", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property f_marbnum() As String
+            Get
+                Return ResourceManager.GetString("f_marbnum", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property f_marval() As String
+            Get
+                Return ResourceManager.GetString("f_marval", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property f_note() As String
+            Get
+                Return ResourceManager.GetString("f_note", resourceCulture)
             End Get
         End Property
 
@@ -8467,6 +9295,24 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property flag() As String
+            Get
+                Return ResourceManager.GetString("flag", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property flag_False() As String
+            Get
+                Return ResourceManager.GetString("flag_False", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property flag_True() As String
+            Get
+                Return ResourceManager.GetString("flag_True", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property flb() As String
             Get
                 Return ResourceManager.GetString("flb", resourceCulture)
@@ -8827,6 +9673,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property FormGeneralPw_Name() As String
+            Get
+                Return ResourceManager.GetString("FormGeneralPw_Name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property FormGeneralPw_Text() As String
+            Get
+                Return ResourceManager.GetString("FormGeneralPw_Text", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property FormPetCommonFontFamilyName() As String
             Get
                 Return ResourceManager.GetString("FormPetCommonFontFamilyName", resourceCulture)
@@ -8851,6 +9709,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property FormsName() As String
+            Get
+                Return ResourceManager.GetString("FormsName", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property FormVetStaff() As String
             Get
                 Return ResourceManager.GetString("FormVetStaff", resourceCulture)
@@ -8860,6 +9724,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property fqi() As String
             Get
                 Return ResourceManager.GetString("fqi", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property framework() As String
+            Get
+                Return ResourceManager.GetString("framework", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property FrameWorkChangeConfig() As String
+            Get
+                Return ResourceManager.GetString("FrameWorkChangeConfig", resourceCulture)
             End Get
         End Property
 
@@ -8896,6 +9772,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property fuz() As String
             Get
                 Return ResourceManager.GetString("fuz", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property FW_DSM_36SUS2() As String
+            Get
+                Return ResourceManager.GetString("FW_DSM_36SUS2", resourceCulture)
             End Get
         End Property
 
@@ -9715,6 +10597,30 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property GeneralLockMenu() As String
+            Get
+                Return ResourceManager.GetString("GeneralLockMenu", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property GeneralLockMenuNoPwCaption() As String
+            Get
+                Return ResourceManager.GetString("GeneralLockMenuNoPwCaption", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property GeneralLockMenuNoPwMsg() As String
+            Get
+                Return ResourceManager.GetString("GeneralLockMenuNoPwMsg", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property GeneralPwMsg() As String
+            Get
+                Return ResourceManager.GetString("GeneralPwMsg", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property geo() As String
             Get
                 Return ResourceManager.GetString("geo", resourceCulture)
@@ -10066,6 +10972,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property gmi() As String
             Get
                 Return ResourceManager.GetString("gmi", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Gothic9() As String
+            Get
+                Return ResourceManager.GetString("Gothic9", resourceCulture)
             End Get
         End Property
 
@@ -12985,6 +13897,42 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property InBnrItbEnd() As String
+            Get
+                Return ResourceManager.GetString("InBnrItbEnd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InBnrItbScolName() As String
+            Get
+                Return ResourceManager.GetString("InBnrItbScolName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InBnrItbT() As String
+            Get
+                Return ResourceManager.GetString("InBnrItbT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InBnrItbTCol() As String
+            Get
+                Return ResourceManager.GetString("InBnrItbTCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InBnrItbTplCol() As String
+            Get
+                Return ResourceManager.GetString("InBnrItbTplCol", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InBnrItbValues() As String
+            Get
+                Return ResourceManager.GetString("InBnrItbValues", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property INF_C_00013() As String
             Get
                 Return ResourceManager.GetString("INF_C_00013", resourceCulture)
@@ -13018,6 +13966,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property INF_C_00024() As String
             Get
                 Return ResourceManager.GetString("INF_C_00024", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property info_notic() As String
+            Get
+                Return ResourceManager.GetString("info_notic", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property info_warn() As String
+            Get
+                Return ResourceManager.GetString("info_warn", resourceCulture)
             End Get
         End Property
 
@@ -13099,6 +14059,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property InquiryTplDbPrefix() As String
+            Get
+                Return ResourceManager.GetString("InquiryTplDbPrefix", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property ins1() As String
             Get
                 Return ResourceManager.GetString("ins1", resourceCulture)
@@ -13162,6 +14128,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property INS_LIKEFOOD_2() As String
             Get
                 Return ResourceManager.GetString("INS_LIKEFOOD_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property insert_admin() As String
+            Get
+                Return ResourceManager.GetString("insert_admin", resourceCulture)
             End Get
         End Property
 
@@ -16609,6 +17581,30 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property KensaTypeCode_NumericTypeCdNo() As String
+            Get
+                Return ResourceManager.GetString("KensaTypeCode_NumericTypeCdNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KensaTypeCode_PN2TypeCdNo() As String
+            Get
+                Return ResourceManager.GetString("KensaTypeCode_PN2TypeCdNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KensaTypeCode_PNTypeCdNo() As String
+            Get
+                Return ResourceManager.GetString("KensaTypeCode_PNTypeCdNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property key_app() As String
+            Get
+                Return ResourceManager.GetString("key_app", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property kij() As String
             Get
                 Return ResourceManager.GetString("kij", resourceCulture)
@@ -17161,6 +18157,96 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Material_Bom_Ins() As String
+            Get
+                Return ResourceManager.GetString("Material_Bom_Ins", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Material_Bom_InsAbtExam_DispError() As String
+            Get
+                Return ResourceManager.GetString("Material_Bom_InsAbtExam_DispError", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermAddLbl() As String
+            Get
+                Return ResourceManager.GetString("MedTermAddLbl", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermCategoryLargeId() As String
+            Get
+                Return ResourceManager.GetString("MedTermCategoryLargeId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermCategoryMidId() As String
+            Get
+                Return ResourceManager.GetString("MedTermCategoryMidId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermEditLbl() As String
+            Get
+                Return ResourceManager.GetString("MedTermEditLbl", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermItemId() As String
+            Get
+                Return ResourceManager.GetString("MedTermItemId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermItemName() As String
+            Get
+                Return ResourceManager.GetString("MedTermItemName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermItemOrder() As String
+            Get
+                Return ResourceManager.GetString("MedTermItemOrder", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermMsgNoName() As String
+            Get
+                Return ResourceManager.GetString("MedTermMsgNoName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermRyokinNo() As String
+            Get
+                Return ResourceManager.GetString("MedTermRyokinNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermSameDay() As String
+            Get
+                Return ResourceManager.GetString("MedTermSameDay", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTermSmerLbl() As String
+            Get
+                Return ResourceManager.GetString("MedTermSmerLbl", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTypeKeyField() As String
+            Get
+                Return ResourceManager.GetString("MedTypeKeyField", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MedTypeValueField() As String
+            Get
+                Return ResourceManager.GetString("MedTypeValueField", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property MEMO_1() As String
             Get
                 Return ResourceManager.GetString("MEMO_1", resourceCulture)
@@ -17557,6 +18643,426 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property msg_cnt_9000() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9000", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9001() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9001", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9002() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9002", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9004() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9004", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9005() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9005", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9006() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9006", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9008() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9008", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9010() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9010", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9011() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9011", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9012() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9012", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9013() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9013", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9014() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9014", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9015() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9015", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9016() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9016", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9017() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9017", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9019() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9019", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9020() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9020", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9021() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9021", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9022() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9022", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9023() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9023", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9024() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9024", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9026() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9026", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9027() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9027", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9029() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9029", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9040() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9040", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9041() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9041", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9042() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9042", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9043() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9043", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9044() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9044", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9046() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9046", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9047() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9047", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9049() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9049", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9050() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9050", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9051() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9051", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9052() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9052", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9053() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9053", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9054() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9054", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9055() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9055", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9056() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9056", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9058() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9058", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9059() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9059", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9061() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9061", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9062() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9062", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9063() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9063", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9064() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9064", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9065() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9065", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9066() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9066", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9067() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9067", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9068() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9068", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9069() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9069", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9070() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9070", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9071() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9071", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9072() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9072", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9073() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9073", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9074() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9074", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9075() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9075", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9076() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9076", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9077() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9077", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9078() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9078", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9079() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9079", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9080() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9080", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9081() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9081", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9082() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9082", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9083() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9083", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9084() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9084", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9085() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9085", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9086() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9086", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9087() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9087", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9088() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9088", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_cnt_9097() As String
+            Get
+                Return ResourceManager.GetString("msg_cnt_9097", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property MSG_COLUMN_COUNT_OR() As String
             Get
                 Return ResourceManager.GetString("MSG_COLUMN_COUNT_OR", resourceCulture)
@@ -17749,6 +19255,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property msg_ins() As String
+            Get
+                Return ResourceManager.GetString("msg_ins", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property MSG_INVALID_TEMPLATE() As String
             Get
                 Return ResourceManager.GetString("MSG_INVALID_TEMPLATE", resourceCulture)
@@ -17923,6 +19435,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property MSG_TITLE_WARNING() As String
+            Get
+                Return ResourceManager.GetString("MSG_TITLE_WARNING", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property msg_upd_category_norow() As String
             Get
                 Return ResourceManager.GetString("msg_upd_category_norow", resourceCulture)
@@ -18049,6 +19567,24 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property MstRyokinPrice() As String
+            Get
+                Return ResourceManager.GetString("MstRyokinPrice", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MstRyokinRyokinName() As String
+            Get
+                Return ResourceManager.GetString("MstRyokinRyokinName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MstRyokinRyokinNo() As String
+            Get
+                Return ResourceManager.GetString("MstRyokinRyokinNo", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property N_KEN_GRP_CD() As String
             Get
                 Return ResourceManager.GetString("N_KEN_GRP_CD", resourceCulture)
@@ -18169,6 +19705,42 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property NekoKensaCo_Const_Henkou() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_Henkou", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_Henshu() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_Henshu", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_ShinkiTouroku() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_ShinkiTouroku", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_Touroku() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_Touroku", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NemRegisterCompleted() As String
+            Get
+                Return ResourceManager.GetString("NemRegisterCompleted", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NemUpdateCompleted() As String
+            Get
+                Return ResourceManager.GetString("NemUpdateCompleted", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property NextValueMark() As String
             Get
                 Return ResourceManager.GetString("NextValueMark", resourceCulture)
@@ -18178,6 +19750,114 @@ Namespace Global.W
         Friend Shared ReadOnly Property nh() As String
             Get
                 Return ResourceManager.GetString("nh", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_ADMIN_AMOUNT() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_ADMIN_AMOUNT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_DB_NO() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_DB_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_EFFICACY_TYPE() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_EFFICACY_TYPE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_JUCHUBANGO() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_JUCHUBANGO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_JUCHUMEISAI_NUMBER() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_JUCHUMEISAI_NUMBER", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_MEDICINE_CODE() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_MEDICINE_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_MEDICINE_NAME() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_MEDICINE_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_MEDICINE_TYPE() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_MEDICINE_TYPE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_PS_NO() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_PS_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_TOKUREI_RYOUKIN_NO() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_TOKUREI_RYOUKIN_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_TREAT_EFFECT() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_TREAT_EFFECT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_TREAT_METHOD() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_TREAT_METHOD", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_TREAT_PART() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_TREAT_PART", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMEPP_URL() As String
+            Get
+                Return ResourceManager.GetString("NMEPP_URL", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMLBG_BUNRUI_CODE() As String
+            Get
+                Return ResourceManager.GetString("NMLBG_BUNRUI_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMLBG_BUNRUI_NAME() As String
+            Get
+                Return ResourceManager.GetString("NMLBG_BUNRUI_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMLBG_BUNRUIKOMOKU_BUNRUI_KUBUN() As String
+            Get
+                Return ResourceManager.GetString("NMLBG_BUNRUIKOMOKU_BUNRUI_KUBUN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NMLBG_DISP_RANGE() As String
+            Get
+                Return ResourceManager.GetString("NMLBG_DISP_RANGE", resourceCulture)
             End Get
         End Property
 
@@ -18226,6 +19906,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property NONE_ROW() As String
             Get
                 Return ResourceManager.GetString("NONE_ROW", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property not_choose() As String
+            Get
+                Return ResourceManager.GetString("not_choose", resourceCulture)
             End Get
         End Property
 
@@ -18391,6 +20077,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property OKCancel() As String
+            Get
+                Return ResourceManager.GetString("OKCancel", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property OK上書き保存します() As String
             Get
                 Return ResourceManager.GetString("OK上書き保存します", resourceCulture)
@@ -18439,9 +20131,21 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property OperatorEqual() As String
+            Get
+                Return ResourceManager.GetString("OperatorEqual", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property ORDER_BY() As String
             Get
                 Return ResourceManager.GetString("ORDER_BY", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property OrderAsc() As String
+            Get
+                Return ResourceManager.GetString("OrderAsc", resourceCulture)
             End Get
         End Property
 
@@ -18469,9 +20173,51 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property P_DB_不良検査会社_コメント() As String
+            Get
+                Return ResourceManager.GetString("P_DB_不良検査会社_コメント", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_DB_不良検査会社_名称() As String
+            Get
+                Return ResourceManager.GetString("P_DB_不良検査会社_名称", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_DB_比較無視フィールド_DB操作() As String
+            Get
+                Return ResourceManager.GetString("P_DB_比較無視フィールド_DB操作", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_DB_比較無視フィールド_管理値() As String
+            Get
+                Return ResourceManager.GetString("P_DB_比較無視フィールド_管理値", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property P_FONT_NAME() As String
             Get
                 Return ResourceManager.GetString("P_FONT_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_错_上書き() As String
+            Get
+                Return ResourceManager.GetString("P_错_上書き", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_错_不良検査会社編集() As String
+            Get
+                Return ResourceManager.GetString("P_错_不良検査会社編集", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_错_不良検査会社追加() As String
+            Get
+                Return ResourceManager.GetString("P_错_不良検査会社追加", resourceCulture)
             End Get
         End Property
 
@@ -18508,6 +20254,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property PCK6_BLD_TYPE_CELL() As String
             Get
                 Return ResourceManager.GetString("PCK6_BLD_TYPE_CELL", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCK7CommonName() As String
+            Get
+                Return ResourceManager.GetString("PCK7CommonName", resourceCulture)
             End Get
         End Property
 
@@ -18817,6 +20569,150 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Pharmacy_admDrg() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_admDrg", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_admRelDrugB() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_admRelDrugB", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugDateA() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugDateA", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugDateEnd() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugDateEnd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugDateStart() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugDateStart", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugDrugCategoryA() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugDrugCategoryA", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugDrugCode() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugDrugCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugNxtFlag() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugNxtFlag", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugRowNo() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugRowNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugSRelDrg() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugSRelDrg", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugStartFlag() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugStartFlag", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugStartFlagFilter() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugStartFlagFilter", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagan() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagan", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUSagDrgB() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUSagDrgB", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagDrgBul() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagDrgBul", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagDrgD() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagDrgD", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagDrgE() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagDrgE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagDrugCode() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagDrugCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagESb() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagESb", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagPrCend() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagPrCend", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsaguc() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsaguc", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagud() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagud", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsague() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsague", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pharmacy_drugUsagUFlag() As String
+            Get
+                Return ResourceManager.GetString("Pharmacy_drugUsagUFlag", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property pkscal() As String
             Get
                 Return ResourceManager.GetString("pkscal", resourceCulture)
@@ -18847,6 +20743,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property port_no_default() As String
+            Get
+                Return ResourceManager.GetString("port_no_default", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property postcode() As String
             Get
                 Return ResourceManager.GetString("postcode", resourceCulture)
@@ -18868,6 +20770,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property powerDisp() As String
             Get
                 Return ResourceManager.GetString("powerDisp", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PrescriptionCaption() As String
+            Get
+                Return ResourceManager.GetString("PrescriptionCaption", resourceCulture)
             End Get
         End Property
 
@@ -18955,9 +20863,69 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property PrtCls_CommasSeparated() As String
+            Get
+                Return ResourceManager.GetString("PrtCls_CommasSeparated", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PrtStyle_ConstMSGBOXTitle() As String
+            Get
+                Return ResourceManager.GetString("PrtStyle_ConstMSGBOXTitle", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PrtStyle_Msg_I013() As String
+            Get
+                Return ResourceManager.GetString("PrtStyle_Msg_I013", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PsGrpFilterSuffix() As String
+            Get
+                Return ResourceManager.GetString("PsGrpFilterSuffix", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PsGrpKeyField() As String
+            Get
+                Return ResourceManager.GetString("PsGrpKeyField", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PsGrpValueField() As String
+            Get
+                Return ResourceManager.GetString("PsGrpValueField", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PSmaster_Nm() As String
+            Get
+                Return ResourceManager.GetString("PSmaster_Nm", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PsUnit_UnitCode() As String
+            Get
+                Return ResourceManager.GetString("PsUnit_UnitCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PsUnit_UnitName() As String
+            Get
+                Return ResourceManager.GetString("PsUnit_UnitName", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property pt() As String
             Get
                 Return ResourceManager.GetString("pt", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ptr_app() As String
+            Get
+                Return ResourceManager.GetString("ptr_app", resourceCulture)
             End Get
         End Property
 
@@ -19045,6 +21013,54 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property PvntAbtData_ExamCode() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_ExamCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_HanteiFlag1() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_HanteiFlag1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_HanteiFlag2() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_HanteiFlag2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_KensaTypeCd() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_KensaTypeCd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_LineNo() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_LineNo", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_MeterAge() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_MeterAge", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_Value1() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_Value1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntAbtData_Value2() As String
+            Get
+                Return ResourceManager.GetString("PvntAbtData_Value2", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property PvntKyokenDisp() As String
             Get
                 Return ResourceManager.GetString("PvntKyokenDisp", resourceCulture)
@@ -19060,6 +21076,48 @@ Namespace Global.W
         Friend Shared ReadOnly Property PvntKyokenTourokU_2() As String
             Get
                 Return ResourceManager.GetString("PvntKyokenTourokU_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntVactype_Ins() As String
+            Get
+                Return ResourceManager.GetString("PvntVactype_Ins", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntVactype_MasterName() As String
+            Get
+                Return ResourceManager.GetString("PvntVactype_MasterName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntVactype_MeterAge() As String
+            Get
+                Return ResourceManager.GetString("PvntVactype_MeterAge", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntVactype_Num() As String
+            Get
+                Return ResourceManager.GetString("PvntVactype_Num", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntVactype_VacchkId() As String
+            Get
+                Return ResourceManager.GetString("PvntVactype_VacchkId", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PW_MST_NEW_PASS() As String
+            Get
+                Return ResourceManager.GetString("PW_MST_NEW_PASS", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PW_MST_NEW_USER() As String
+            Get
+                Return ResourceManager.GetString("PW_MST_NEW_USER", resourceCulture)
             End Get
         End Property
 
@@ -19093,6 +21151,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Quote() As String
+            Get
+                Return ResourceManager.GetString("Quote", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property QuoteComma() As String
+            Get
+                Return ResourceManager.GetString("QuoteComma", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property QuotedStrSQL() As String
             Get
                 Return ResourceManager.GetString("QuotedStrSQL", resourceCulture)
@@ -19114,6 +21184,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property READING_27() As String
             Get
                 Return ResourceManager.GetString("READING_27", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property RecieiptUsageDrugBBul() As String
+            Get
+                Return ResourceManager.GetString("RecieiptUsageDrugBBul", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property RedPC415SerialPort() As String
+            Get
+                Return ResourceManager.GetString("RedPC415SerialPort", resourceCulture)
             End Get
         End Property
 
@@ -19168,6 +21250,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property ReportName() As String
             Get
                 Return ResourceManager.GetString("ReportName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property reportprinter() As String
+            Get
+                Return ResourceManager.GetString("reportprinter", resourceCulture)
             End Get
         End Property
 
@@ -19501,6 +21589,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property save_erroe_title() As String
+            Get
+                Return ResourceManager.GetString("save_erroe_title", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property SaveButton() As String
             Get
                 Return ResourceManager.GetString("SaveButton", resourceCulture)
@@ -19522,6 +21616,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property SAVED_ALSO_RECEIPT() As String
             Get
                 Return ResourceManager.GetString("SAVED_ALSO_RECEIPT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ScBnrItbTCol() As String
+            Get
+                Return ResourceManager.GetString("ScBnrItbTCol", resourceCulture)
             End Get
         End Property
 
@@ -19582,6 +21682,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property search_word() As String
             Get
                 Return ResourceManager.GetString("search_word", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property SecondryCloseConfirmation() As String
+            Get
+                Return ResourceManager.GetString("SecondryCloseConfirmation", resourceCulture)
             End Get
         End Property
 
@@ -20113,6 +22219,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property SQL_SELECT() As String
+            Get
+                Return ResourceManager.GetString("SQL_SELECT", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property SQL_SELECT_MITEKI() As String
             Get
                 Return ResourceManager.GetString("SQL_SELECT_MITEKI", resourceCulture)
@@ -20263,6 +22375,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property str_Admin() As String
+            Get
+                Return ResourceManager.GetString("str_Admin", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property str_AdminAndStaff() As String
+            Get
+                Return ResourceManager.GetString("str_AdminAndStaff", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property str_alert_max20length() As String
             Get
                 Return ResourceManager.GetString("str_alert_max20length", resourceCulture)
@@ -20299,6 +22423,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property str_ConfNokori() As String
+            Get
+                Return ResourceManager.GetString("str_ConfNokori", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property Str_DelEnd() As String
             Get
                 Return ResourceManager.GetString("Str_DelEnd", resourceCulture)
@@ -20326,6 +22456,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property Str_DetailCol4() As String
             Get
                 Return ResourceManager.GetString("Str_DetailCol4", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property str_Disable() As String
+            Get
+                Return ResourceManager.GetString("str_Disable", resourceCulture)
             End Get
         End Property
 
@@ -20365,9 +22501,21 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property STR_MED_TYPE_OTHER() As String
+            Get
+                Return ResourceManager.GetString("STR_MED_TYPE_OTHER", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property str_name() As String
             Get
                 Return ResourceManager.GetString("str_name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property str_None() As String
+            Get
+                Return ResourceManager.GetString("str_None", resourceCulture)
             End Get
         End Property
 
@@ -20785,6 +22933,36 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property StringMsgWarn0038() As String
+            Get
+                Return ResourceManager.GetString("StringMsgWarn0038", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property StringMsgWarn0039() As String
+            Get
+                Return ResourceManager.GetString("StringMsgWarn0039", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property strUpdateCommon_NewFormat() As String
+            Get
+                Return ResourceManager.GetString("strUpdateCommon_NewFormat", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property strUpdateCommon_SimpleFormat() As String
+            Get
+                Return ResourceManager.GetString("strUpdateCommon_SimpleFormat", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property strUpdateCommon_WhereMST() As String
+            Get
+                Return ResourceManager.GetString("strUpdateCommon_WhereMST", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property sub_category_name() As String
             Get
                 Return ResourceManager.GetString("sub_category_name", resourceCulture)
@@ -20821,6 +22999,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property symSQL_eq() As String
+            Get
+                Return ResourceManager.GetString("symSQL_eq", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property sys_common_ab_title() As String
             Get
                 Return ResourceManager.GetString("sys_common_ab_title", resourceCulture)
@@ -20836,6 +23020,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property SYSTEM_ADMINISTRATOR() As String
             Get
                 Return ResourceManager.GetString("SYSTEM_ADMINISTRATOR", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property SystemWindowsName() As String
+            Get
+                Return ResourceManager.GetString("SystemWindowsName", resourceCulture)
             End Get
         End Property
 
@@ -20932,6 +23122,24 @@ Namespace Global.W
         Friend Shared ReadOnly Property tax() As String
             Get
                 Return ResourceManager.GetString("tax", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property TBL_MASTER() As String
+            Get
+                Return ResourceManager.GetString("TBL_MASTER", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property TBL_PRINTER() As String
+            Get
+                Return ResourceManager.GetString("TBL_PRINTER", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property TBL_SETTING() As String
+            Get
+                Return ResourceManager.GetString("TBL_SETTING", resourceCulture)
             End Get
         End Property
 
@@ -21319,6 +23527,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property UpdateConfirmation() As String
+            Get
+                Return ResourceManager.GetString("UpdateConfirmation", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property UpdateStrIsUse1() As String
             Get
                 Return ResourceManager.GetString("UpdateStrIsUse1", resourceCulture)
@@ -21445,6 +23659,66 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VAC_CHK_STATUS() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VAC_CHK_STATUS", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VAC_KB() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VAC_KB", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VAC_NM() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VAC_NM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VAC_STATUS() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VAC_STATUS", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VAC_TATE_GATE() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VAC_TATE_GATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VAC_YOKO_GATE() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VAC_YOKO_GATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_C_CLM_NAME_VACCD() As String
+            Get
+                Return ResourceManager.GetString("VacChk_C_CLM_NAME_VACCD", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_DB_PCKMST() As String
+            Get
+                Return ResourceManager.GetString("VacChk_DB_PCKMST", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_DB_PCKPROC() As String
+            Get
+                Return ResourceManager.GetString("VacChk_DB_PCKPROC", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property VacChk_M0001() As String
+            Get
+                Return ResourceManager.GetString("VacChk_M0001", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property VAL_BACK_IMG() As String
             Get
                 Return ResourceManager.GetString("VAL_BACK_IMG", resourceCulture)
@@ -21562,6 +23836,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property WHERE_type_2() As String
             Get
                 Return ResourceManager.GetString("WHERE_type_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property WhereIdIn() As String
+            Get
+                Return ResourceManager.GetString("WhereIdIn", resourceCulture)
             End Get
         End Property
 
@@ -21715,9 +23995,153 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property カラム_ID() As String
+            Get
+                Return ResourceManager.GetString("カラム_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property カラム_中分類ID() As String
+            Get
+                Return ResourceManager.GetString("カラム_中分類ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property カラム_中分類名() As String
+            Get
+                Return ResourceManager.GetString("カラム_中分類名", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property カラム_大分類ID() As String
+            Get
+                Return ResourceManager.GetString("カラム_大分類ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property カラム_大分類名() As String
+            Get
+                Return ResourceManager.GetString("カラム_大分類名", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property カラム_累積表示順IN中分類() As String
+            Get
+                Return ResourceManager.GetString("カラム_累積表示順IN中分類", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_btn_cancel() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_btn_cancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_btn_ok() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_btn_ok", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_Label1() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_Label1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_Label3() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_Label3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_lbl_cate_large_name() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_lbl_cate_large_name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_pnl_btns() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_pnl_btns", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property コントロール名_tbx_name() As String
+            Get
+                Return ResourceManager.GetString("コントロール名_tbx_name", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ソート_ID() As String
+            Get
+                Return ResourceManager.GetString("ソート_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ソート_累積表示順IN中分類() As String
+            Get
+                Return ResourceManager.GetString("ソート_累積表示順IN中分類", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property タイトル_中分類() As String
+            Get
+                Return ResourceManager.GetString("タイトル_中分類", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property テキスト_btn_cancel() As String
+            Get
+                Return ResourceManager.GetString("テキスト_btn_cancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property テキスト_btn_ok() As String
+            Get
+                Return ResourceManager.GetString("テキスト_btn_ok", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property テキスト_Label1() As String
+            Get
+                Return ResourceManager.GetString("テキスト_Label1", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property バツイチ編集を破棄する() As String
             Get
                 Return ResourceManager.GetString("バツイチ編集を破棄する", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property フォント名_ボタン() As String
+            Get
+                Return ResourceManager.GetString("フォント名_ボタン", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property フォント名_標準() As String
+            Get
+                Return ResourceManager.GetString("フォント名_標準", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property フォーム名_DialogEkarteMedTermCateMidAddEdit() As String
+            Get
+                Return ResourceManager.GetString("フォーム名_DialogEkarteMedTermCateMidAddEdit", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property ボタン_中分類名() As String
+            Get
+                Return ResourceManager.GetString("ボタン_中分類名", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property メッセージ_中分類名入力忘れ() As String
+            Get
+                Return ResourceManager.GetString("メッセージ_中分類名入力忘れ", resourceCulture)
             End Get
         End Property
 
@@ -21886,6 +24310,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property 更新_() As String
             Get
                 Return ResourceManager.GetString("更新_", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property 条件_中分類ID() As String
+            Get
+                Return ResourceManager.GetString("条件_中分類ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property 条件_大分類ID() As String
+            Get
+                Return ResourceManager.GetString("条件_大分類ID", resourceCulture)
             End Get
         End Property
 

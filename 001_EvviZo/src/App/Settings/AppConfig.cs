@@ -222,6 +222,9 @@ namespace App.Settings
             Anicom = 1,
             IPet = 2,
             PetAndFamily = 3,
+            PF = PetAndFamily,
+            GoodCustomer = 4,
+            Windows = 5,
         }
 
         /// <summary>

@@ -5,7 +5,7 @@ namespace EvviZo.My.Resources
 	[System.Diagnostics.DebuggerNonUserCode()]
 	[Microsoft.VisualBasic.CompilerServices.StandardModule()]
 	[Microsoft.VisualBasic.HideModuleName()]
-	internal sealed class Resources
+	internal sealed partial class Resources
 	{
 
 		private static System.Resources.ResourceManager resourceMan;

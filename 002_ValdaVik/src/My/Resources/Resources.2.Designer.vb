@@ -5,6 +5,552 @@ Namespace My.Resources
 
     Partial Friend Module Resources
 
+        Friend ReadOnly Property GRID_COLOR_STYLE_WHITE() As String
+            Get
+                Return ResourceManager.GetString("GRID_COLOR_STYLE_WHITE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property GRID_COLOR_STYLE_G1() As String
+            Get
+                Return ResourceManager.GetString("GRID_COLOR_STYLE_G1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property GRID_REG_KEY_EKARTE_PRESCRIPTION() As String
+            Get
+                Return ResourceManager.GetString("GRID_REG_KEY_EKARTE_PRESCRIPTION", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property REG_SECTION_GRID() As String
+            Get
+                Return ResourceManager.GetString("REG_SECTION_GRID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SUFFIX_COL_ORDER() As String
+            Get
+                Return ResourceManager.GetString("SUFFIX_COL_ORDER", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SYMBOL_DC_SEMICORON() As String
+            Get
+                Return ResourceManager.GetString("SYMBOL_DC_SEMICORON", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_SUFFIX_TRASH_BOX() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_SUFFIX_TRASH_BOX", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_SUFFIX_TRASH_BOX_ACKEAR() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_SUFFIX_TRASH_BOX_ACKEAR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_HEADER_PS_NO() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_HEADER_PS_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_HEADER_ORIGINAL_NAME() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_HEADER_ORIGINAL_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_HEADER_TUBO_LH_CD() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_HEADER_TUBO_LH_CD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_HEADER_KIHON_LH_CD() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_HEADER_KIHON_LH_CD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_CAPTION_ORIGINAL_NAME() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_CAPTION_ORIGINAL_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_HEADER_IMPORT_DATE() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_HEADER_IMPORT_DATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_GRID_HEADER_RESIDENTIAL_HISTORY_START_DATE() As String
+            Get
+                Return ResourceManager.GetString("INI_GRID_HEADER_RESIDENTIAL_HISTORY_START_DATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property PS_NO_HEADER_PREFIX() As String
+            Get
+                Return ResourceManager.GetString("PS_NO_HEADER_PREFIX", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_SYMBOL_ASC() As String
+            Get
+                Return ResourceManager.GetString("SORT_SYMBOL_ASC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_SYMBOL_DESC() As String
+            Get
+                Return ResourceManager.GetString("SORT_SYMBOL_DESC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_Q_DISCARD_DATA_AND_EXIT() As String
+            Get
+                Return ResourceManager.GetString("INI_Q_DISCARD_DATA_AND_EXIT", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_NOTICE() As String
+            Get
+                Return ResourceManager.GetString("INI_NOTICE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_PS_NO() As String
+            Get
+                Return ResourceManager.GetString("SORT_PS_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_PS_NO() As String
+            Get
+                Return ResourceManager.GetString("INI_PS_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_ADDED() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_ADDED", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_P_CHOICE_ITEM_P_ASTERISK() As String
+            Get
+                Return ResourceManager.GetString("INI_P_CHOICE_ITEM_P_ASTERISK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_P_CHOISE_ITEM() As String
+            Get
+                Return ResourceManager.GetString("INI_P_CHOISE_ITEM", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FILTER_PS_NO() As String
+            Get
+                Return ResourceManager.GetString("FILTER_PS_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_TUBO_L_CD() As String
+            Get
+                Return ResourceManager.GetString("INI_TUBO_L_CD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FILTER_PT_ID() As String
+            Get
+                Return ResourceManager.GetString("FILTER_PT_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ENC_SINGLE() As String
+            Get
+                Return ResourceManager.GetString("ENC_SINGLE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_ORIGINAL_NAME() As String
+            Get
+                Return ResourceManager.GetString("INI_ORIGINAL_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_PT_ORIGINAL_NAME() As String
+            Get
+                Return ResourceManager.GetString("INI_PT_ORIGINAL_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FILTER_RP_NO() As String
+            Get
+                Return ResourceManager.GetString("FILTER_RP_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_IMPORT_DATE() As String
+            Get
+                Return ResourceManager.GetString("INI_IMPORT_DATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_DRUG_IMPORT_DATE() As String
+            Get
+                Return ResourceManager.GetString("INI_DRUG_IMPORT_DATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_EDITED() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_EDITED", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_NO_CHANGED() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_NO_CHANGED", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_IS_INSTRUCTION() As String
+            Get
+                Return ResourceManager.GetString("INI_IS_INSTRUCTION", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_PRE_NAME_SPACE() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_PRE_NAME_SPACE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_NO_NEED_TO_DELETE() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_NO_NEED_TO_DELETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_NOTICE_PRE_DELETED() As String
+            Get
+                Return ResourceManager.GetString("INI_NOTICE_PRE_DELETED", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_DELETE_C() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_DELETE_C", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_DELETE_REALLY() As String
+            Get
+                Return ResourceManager.GetString("INI_DELETE_REALLY", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_DELETED() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_DELETED", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_ENABLE_CHK() As String
+            Get
+                Return ResourceManager.GetString("INI_ENABLE_CHK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ENABLE_CHK() As String
+            Get
+                Return ResourceManager.GetString("ENABLE_CHK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_SORT_NO() As String
+            Get
+                Return ResourceManager.GetString("INI_SORT_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SELECT_FROM() As String
+            Get
+                Return ResourceManager.GetString("SQL_SELECT_FROM", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_WHERE_EKART_SEND_STATUS() As String
+            Get
+                Return ResourceManager.GetString("SQL_WHERE_EKART_SEND_STATUS", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_IRYO12_DET_LIST() As String
+            Get
+                Return ResourceManager.GetString("SQL_IRYO12_DET_LIST", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_IRYO12_DRUG_LIST() As String
+            Get
+                Return ResourceManager.GetString("SQL_IRYO12_DRUG_LIST", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SELECT_GROUP_ID() As String
+            Get
+                Return ResourceManager.GetString("SQL_SELECT_GROUP_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property GROUP_ID() As String
+            Get
+                Return ResourceManager.GetString("GROUP_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SELECT_MED_REGISTRATION_DATA() As String
+            Get
+                Return ResourceManager.GetString("SQL_SELECT_MED_REGISTRATION_DATA", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SELECT_MED_REGISTRATION_DATA_SUFFIX() As String
+            Get
+                Return ResourceManager.GetString("SQL_SELECT_MED_REGISTRATION_DATA_SUFFIX", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NOTICE_FAILED_GET_USER_GROUP() As String
+            Get
+                Return ResourceManager.GetString("NOTICE_FAILED_GET_USER_GROUP", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_ERROR() As String
+            Get
+                Return ResourceManager.GetString("INI_ERROR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_PS_NO_ASC() As String
+            Get
+                Return ResourceManager.GetString("SORT_PS_NO_ASC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_PS_NO_DESC() As String
+            Get
+                Return ResourceManager.GetString("SORT_PS_NO_DESC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_DRUG_NAME_ASC() As String
+            Get
+                Return ResourceManager.GetString("SORT_DRUG_NAME_ASC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_DRUG_NAME_DESC() As String
+            Get
+                Return ResourceManager.GetString("SORT_DRUG_NAME_DESC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_GROUP_ASC() As String
+            Get
+                Return ResourceManager.GetString("SORT_GROUP_ASC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_GROUP_DESC() As String
+            Get
+                Return ResourceManager.GetString("SORT_GROUP_DESC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_CATEGORY_ASC() As String
+            Get
+                Return ResourceManager.GetString("SORT_CATEGORY_ASC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SORT_CATEGORY_DESC() As String
+            Get
+                Return ResourceManager.GetString("SORT_CATEGORY_DESC", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_CM_CODE() As String
+            Get
+                Return ResourceManager.GetString("INI_CM_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_PT_NAME() As String
+            Get
+                Return ResourceManager.GetString("INI_PT_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_PT_ID() As String
+            Get
+                Return ResourceManager.GetString("INI_PT_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_CMEDICALLIST_KIHON_LH_CD() As String
+            Get
+                Return ResourceManager.GetString("INI_CMEDICALLIST_KIHON_LH_CD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_REP_CLASS_CODE() As String
+            Get
+                Return ResourceManager.GetString("INI_REP_CLASS_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_FILEPATH() As String
+            Get
+                Return ResourceManager.GetString("INI_FILEPATH", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DOUBLE_QUOTE() As String
+            Get
+                Return ResourceManager.GetString("DOUBLE_QUOTE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NEWLINE() As String
+            Get
+                Return ResourceManager.GetString("NEWLINE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_FILE_NAME() As String
+            Get
+                Return ResourceManager.GetString("INI_FILE_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_RP() As String
+            Get
+                Return ResourceManager.GetString("INI_RP", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_BUNKI_CD() As String
+            Get
+                Return ResourceManager.GetString("INI_BUNKI_CD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_REMARK() As String
+            Get
+                Return ResourceManager.GetString("INI_REMARK", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_PT_CODE() As String
+            Get
+                Return ResourceManager.GetString("INI_PT_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_UPDATE_HEAD() As String
+            Get
+                Return ResourceManager.GetString("SQL_UPDATE_HEAD", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SET_PT_NAME() As String
+            Get
+                Return ResourceManager.GetString("SQL_SET_PT_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_WHERE_PT_CODE() As String
+            Get
+                Return ResourceManager.GetString("SQL_WHERE_PT_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_STATEMENT_END() As String
+            Get
+                Return ResourceManager.GetString("SQL_STATEMENT_END", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INI_DRUG_CODE() As String
+            Get
+                Return ResourceManager.GetString("INI_DRUG_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_SET_DRUG_NAME() As String
+            Get
+                Return ResourceManager.GetString("SQL_SET_DRUG_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SQL_WHERE_DRUG_CODE() As String
+            Get
+                Return ResourceManager.GetString("SQL_WHERE_DRUG_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkPrescriptionFileDuplicateMedicine() As String
+            Get
+                Return ResourceManager.GetString("EkPrescriptionFileDuplicateMedicine", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkPrescriptionFileDuplicateDosage() As String
+            Get
+                Return ResourceManager.GetString("EkPrescriptionFileDuplicateDosage", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkPrescriptionFileRowItemCheck0() As String
+            Get
+                Return ResourceManager.GetString("EkPrescriptionFileRowItemCheck0", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkPrescriptionFileMedicineCode() As String
+            Get
+                Return ResourceManager.GetString("EkPrescriptionFileMedicineCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkPrescriptionFileMedicineInfo() As String
+            Get
+                Return ResourceManager.GetString("EkPrescriptionFileMedicineInfo", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkPrintMTMSRowAt() As String
+            Get
+                Return ResourceManager.GetString("EkPrintMTMSRowAt", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property EkMTMSErrorCaption() As String
+            Get
+                Return ResourceManager.GetString("EkMTMSErrorCaption", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property MstClinicLoadError() As String
             Get
                 Return ResourceManager.GetString("MstClinicLoadError", resourceCulture)

@@ -1,0 +1,135 @@
+using System;
+using System.Windows.Forms;
+using System.Data;
+using System.Data.SqlClient;
+using System.Drawing;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	public partial class DialogConsultImg_DateChange
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.Panel1 = new System.Windows.Forms.Panel();
+			this.btn_ok = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
+			this.lbl_consult_date = new System.Windows.Forms.Label();
+			this.Label1 = new System.Windows.Forms.Label();
+			this.Label3 = new System.Windows.Forms.Label();
+			this.Label21 = new System.Windows.Forms.Label();
+			this.tbx_consult_date_dest = new System.Windows.Forms.TextBox();
+			this.btn_consult_date_dest_calendar = new System.Windows.Forms.Button();
+			this.btn_dummy = new System.Windows.Forms.Button();
+			this.btn_today = new System.Windows.Forms.Button();
+			this.Panel1.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(12, 12);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_ok
+			//
+			this.btn_ok.Location = new System.Drawing.Point(218, 12);
+			this.btn_ok.Name = "btn_ok";
+			this.btn_ok.Size = new System.Drawing.Size(88, 28);
+			this.btn_ok.TabIndex = 1;
+			this.btn_ok.Text = "OK";
+			this.btn_ok.UseVisualStyleBackColor = true;
+			//
+			// btn_cancel
+			//
+			this.btn_cancel.Location = new System.Drawing.Point(312, 12);
+			this.btn_cancel.Name = "btn_cancel";
+			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_cancel.TabIndex = 2;
+			this.btn_cancel.Text = "キャンセル";
+			this.btn_cancel.UseVisualStyleBackColor = true;
+			//
+			// lbl_consult_date
+			//
+			this.lbl_consult_date.Location = new System.Drawing.Point(406, 12);
+			this.lbl_consult_date.Name = "lbl_consult_date";
+			this.lbl_consult_date.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(512, 12);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(618, 12);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label21
+			//
+			this.Label21.Location = new System.Drawing.Point(12, 138);
+			this.Label21.Name = "Label21";
+			this.Label21.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_consult_date_dest
+			//
+			this.tbx_consult_date_dest.Location = new System.Drawing.Point(118, 138);
+			this.tbx_consult_date_dest.Name = "tbx_consult_date_dest";
+			this.tbx_consult_date_dest.Size = new System.Drawing.Size(160, 23);
+			this.tbx_consult_date_dest.TabIndex = 7;
+			//
+			// btn_consult_date_dest_calendar
+			//
+			this.btn_consult_date_dest_calendar.Location = new System.Drawing.Point(284, 138);
+			this.btn_consult_date_dest_calendar.Name = "btn_consult_date_dest_calendar";
+			this.btn_consult_date_dest_calendar.Size = new System.Drawing.Size(88, 28);
+			this.btn_consult_date_dest_calendar.TabIndex = 8;
+			this.btn_consult_date_dest_calendar.UseVisualStyleBackColor = true;
+			//
+			// btn_dummy
+			//
+			this.btn_dummy.Location = new System.Drawing.Point(378, 138);
+			this.btn_dummy.Name = "btn_dummy";
+			this.btn_dummy.Size = new System.Drawing.Size(88, 28);
+			this.btn_dummy.TabIndex = 9;
+			this.btn_dummy.UseVisualStyleBackColor = true;
+			//
+			// btn_today
+			//
+			this.btn_today.Location = new System.Drawing.Point(472, 138);
+			this.btn_today.Name = "btn_today";
+			this.btn_today.Size = new System.Drawing.Size(88, 28);
+			this.btn_today.TabIndex = 10;
+			this.btn_today.Text = "今日";
+			this.btn_today.UseVisualStyleBackColor = true;
+			//
+			// DialogConsultImg_DateChange
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 178);
+			this.Controls.Add(this.btn_today);
+			this.Controls.Add(this.btn_dummy);
+			this.Controls.Add(this.btn_consult_date_dest_calendar);
+			this.Controls.Add(this.tbx_consult_date_dest);
+			this.Controls.Add(this.Label21);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.lbl_consult_date);
+			this.Controls.Add(this.btn_cancel);
+			this.Controls.Add(this.btn_ok);
+			this.Controls.Add(this.Panel1);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogConsultImg_DateChange";
+			this.Panel1.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

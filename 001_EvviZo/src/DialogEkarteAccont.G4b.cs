@@ -1,0 +1,1024 @@
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Data;
+using System.Data.SqlClient;
+using System.Diagnostics;
+using System.Drawing;
+using System.Runtime.CompilerServices;
+using System.Text;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class DialogEkarteAccont
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.pnl_btns = new Panel();
+			this.btn_close = new Button();
+			this.btn_ok = new Button();
+			this.Panel1 = new Panel();
+			this.Label18 = new Label();
+			this.Label11 = new Label();
+			this.tbx_search = new TextBox();
+			this.Label7 = new Label();
+			this.dbtn_consult_category8 = new DropDownButton();
+			this.dbtn_consult_category7 = new DropDownButton();
+			this.dbtn_consult_category6 = new DropDownButton();
+			this.dbtn_consult_category5 = new DropDownButton();
+			this.dbtn_consult_category4 = new DropDownButton();
+			this.dbtn_consult_category3 = new DropDownButton();
+			this.dbtn_consult_category2 = new DropDownButton();
+			this.dbtn_consult_category1 = new DropDownButton();
+			this.btn_paste_spec = new Button();
+			this.btn_do_lastspec = new Button();
+			this.btn_setspec = new Button();
+			this.pnl_contentslist = new Panel();
+			this.c1fg_contents = new C1.Win.C1FlexGrid.C1FlexGrid();
+			this.pnl_contents_disptype = new Panel();
+			this.lbl_ryokin_disp_type = new Label();
+			this.btn_ryokin_disp_type = new Button();
+			this.rbtn_disp_both = new RadioButton();
+			this.rbtn_disp_supplement = new RadioButton();
+			this.rbtn_disp_normal = new RadioButton();
+			this.pnl_set_contents = new Panel();
+			this.c1fg_specset = new C1.Win.C1FlexGrid.C1FlexGrid();
+			this.Panel4 = new Panel();
+			this.pnl_discount = new Panel();
+			this.Label57 = new Label();
+			this.tbx_discount_by_spec = new TextBox();
+			this.btn_change_discount_by_spec = new Button();
+			this.FlowLayoutPanel1 = new FlowLayoutPanel();
+			this.pnl_diagnosis_anicom_ipet = new Panel();
+			this.GroupBox13 = new GroupBox();
+			this.btn_diagnosis = new Button();
+			this.tbx_diagnosis2_anicom_ipet = new TextBox();
+			this.tbx_diagnosis1_anicom_ipet = new TextBox();
+			this.pnl_spec_detail = new Panel();
+			this.c1fg_spec_detail = new C1.Win.C1FlexGrid.C1FlexGrid();
+			this.Panel5 = new Panel();
+			this.lbl_detaillist_subtotal = new Label();
+			this.Label9 = new Label();
+			this.Panel3 = new Panel();
+			this.lbl_detaillist_count = new Label();
+			this.Label13 = new Label();
+			this.btn_del_select = new Button();
+			this.btn_del_all = new Button();
+			this.btn_do_last_diag_anicom_ipet = new Button();
+			this.Label1 = new Label();
+			this.Label2 = new Label();
+			this.Label3 = new Label();
+			this.gbx_ins = new GroupBox();
+			this.lbl_ins_msg = new Label();
+			this.Label8 = new Label();
+			this.Label5 = new Label();
+			this.Label4 = new Label();
+			this.lbl_ins_limitdate = new Label();
+			this.lbl_ins_no = new Label();
+			this.lbl_ins_corpname = new Label();
+			this.Label15 = new Label();
+			this.lbl_pet_name = new Label();
+			this.lbl_vet_name = new Label();
+			this.lbl_consult_date = new Label();
+			this.Label16 = new Label();
+			this.Label17 = new Label();
+			this.Label19 = new Label();
+			this.pbx_discount_by_pet = new PictureBox();
+			this.Label20 = new Label();
+			this.Label21 = new Label();
+			this.lbl_karte_no = new Label();
+			this.pnl_diagnosis_pf = new Panel();
+			this.GroupBox4 = new GroupBox();
+			this.btn_do_last_diag2_pf = new Button();
+			this.tbx_diagnosis2_pf = new TextBox();
+			this.btn_set_today2 = new Button();
+			this.btn_set_yesterday2 = new Button();
+			this.btn_diagnosis2_pf = new Button();
+			this.btn_onsetdate2_calender = new Button();
+			this.Label10 = new Label();
+			this.Label12 = new Label();
+			this.tbx_onsetdate2_pf = new TextBox();
+			this.GroupBox3 = new GroupBox();
+			this.btn_do_last_diag1_pf = new Button();
+			this.tbx_diagnosis1_pf = new TextBox();
+			this.btn_set_today1 = new Button();
+			this.btn_set_yesterday1 = new Button();
+			this.btn_diagnosis1_pf = new Button();
+			this.btn_onsetdate1_calender = new Button();
+			this.Label14 = new Label();
+			this.Label22 = new Label();
+			this.tbx_onsetdate1_pf = new TextBox();
+			this.pnl_DEBUG_ins = new Panel();
+			this.Label6 = new Label();
+			this.btn_DEBUG_ins_calc = new Button();
+			this.lbl_DEBUG_inspayment = new Label();
+			this.cbx_p2_ins_op = new CheckBox();
+			this.pnl_p2_ins_setting_inpatient_count = new Panel();
+			this.updown_p2_ins_inpatient_count = new NumericUpDown();
+			this.Label23 = new Label();
+			this.rbtn_p2_ins_outpatient = new RadioButton();
+			this.rbtn_p2_ins_inpatient = new RadioButton();
+			this.btn_copy_spec_detail = new Button();
+			this.btn_sort_spec_detail = new Button();
+			this.pnl_btns.SuspendLayout();
+			this.Panel1.SuspendLayout();
+			this.pnl_contentslist.SuspendLayout();
+			this.pnl_contents_disptype.SuspendLayout();
+			this.pnl_set_contents.SuspendLayout();
+			this.Panel4.SuspendLayout();
+			this.pnl_discount.SuspendLayout();
+			this.FlowLayoutPanel1.SuspendLayout();
+			this.pnl_diagnosis_anicom_ipet.SuspendLayout();
+			this.GroupBox13.SuspendLayout();
+			this.pnl_spec_detail.SuspendLayout();
+			this.Panel5.SuspendLayout();
+			this.Panel3.SuspendLayout();
+			this.gbx_ins.SuspendLayout();
+			this.pnl_diagnosis_pf.SuspendLayout();
+			this.GroupBox4.SuspendLayout();
+			this.GroupBox3.SuspendLayout();
+			this.pnl_DEBUG_ins.SuspendLayout();
+			this.pnl_p2_ins_setting_inpatient_count.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// pnl_btns
+			//
+			this.pnl_btns.Location = new System.Drawing.Point(12, 12);
+			this.pnl_btns.Name = "pnl_btns";
+			this.pnl_btns.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_close
+			//
+			this.btn_close.Location = new System.Drawing.Point(218, 12);
+			this.btn_close.Name = "btn_close";
+			this.btn_close.Size = new System.Drawing.Size(88, 28);
+			this.btn_close.TabIndex = 1;
+			this.btn_close.Text = "閉じる";
+			this.btn_close.UseVisualStyleBackColor = true;
+			//
+			// btn_ok
+			//
+			this.btn_ok.Location = new System.Drawing.Point(312, 12);
+			this.btn_ok.Name = "btn_ok";
+			this.btn_ok.Size = new System.Drawing.Size(88, 28);
+			this.btn_ok.TabIndex = 2;
+			this.btn_ok.Text = "OK";
+			this.btn_ok.UseVisualStyleBackColor = true;
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(406, 12);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label18
+			//
+			this.Label18.Location = new System.Drawing.Point(612, 12);
+			this.Label18.Name = "Label18";
+			this.Label18.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label11
+			//
+			this.Label11.Location = new System.Drawing.Point(12, 138);
+			this.Label11.Name = "Label11";
+			this.Label11.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_search
+			//
+			this.tbx_search.Location = new System.Drawing.Point(118, 138);
+			this.tbx_search.Name = "tbx_search";
+			this.tbx_search.Size = new System.Drawing.Size(160, 23);
+			this.tbx_search.TabIndex = 6;
+			//
+			// Label7
+			//
+			this.Label7.Location = new System.Drawing.Point(284, 138);
+			this.Label7.Name = "Label7";
+			this.Label7.Size = new System.Drawing.Size(100, 20);
+			//
+			// dbtn_consult_category8
+			//
+			this.dbtn_consult_category8.Location = new System.Drawing.Point(390, 138);
+			this.dbtn_consult_category8.Name = "dbtn_consult_category8";
+			this.dbtn_consult_category8.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category8.TabIndex = 8;
+			this.dbtn_consult_category8.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category7
+			//
+			this.dbtn_consult_category7.Location = new System.Drawing.Point(484, 138);
+			this.dbtn_consult_category7.Name = "dbtn_consult_category7";
+			this.dbtn_consult_category7.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category7.TabIndex = 9;
+			this.dbtn_consult_category7.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category6
+			//
+			this.dbtn_consult_category6.Location = new System.Drawing.Point(578, 138);
+			this.dbtn_consult_category6.Name = "dbtn_consult_category6";
+			this.dbtn_consult_category6.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category6.TabIndex = 10;
+			this.dbtn_consult_category6.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category5
+			//
+			this.dbtn_consult_category5.Location = new System.Drawing.Point(672, 138);
+			this.dbtn_consult_category5.Name = "dbtn_consult_category5";
+			this.dbtn_consult_category5.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category5.TabIndex = 11;
+			this.dbtn_consult_category5.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category4
+			//
+			this.dbtn_consult_category4.Location = new System.Drawing.Point(12, 172);
+			this.dbtn_consult_category4.Name = "dbtn_consult_category4";
+			this.dbtn_consult_category4.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category4.TabIndex = 12;
+			this.dbtn_consult_category4.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category3
+			//
+			this.dbtn_consult_category3.Location = new System.Drawing.Point(106, 172);
+			this.dbtn_consult_category3.Name = "dbtn_consult_category3";
+			this.dbtn_consult_category3.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category3.TabIndex = 13;
+			this.dbtn_consult_category3.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category2
+			//
+			this.dbtn_consult_category2.Location = new System.Drawing.Point(200, 172);
+			this.dbtn_consult_category2.Name = "dbtn_consult_category2";
+			this.dbtn_consult_category2.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category2.TabIndex = 14;
+			this.dbtn_consult_category2.UseVisualStyleBackColor = true;
+			//
+			// dbtn_consult_category1
+			//
+			this.dbtn_consult_category1.Location = new System.Drawing.Point(294, 172);
+			this.dbtn_consult_category1.Name = "dbtn_consult_category1";
+			this.dbtn_consult_category1.Size = new System.Drawing.Size(88, 28);
+			this.dbtn_consult_category1.TabIndex = 15;
+			this.dbtn_consult_category1.UseVisualStyleBackColor = true;
+			//
+			// btn_paste_spec
+			//
+			this.btn_paste_spec.Location = new System.Drawing.Point(388, 172);
+			this.btn_paste_spec.Name = "btn_paste_spec";
+			this.btn_paste_spec.Size = new System.Drawing.Size(88, 28);
+			this.btn_paste_spec.TabIndex = 16;
+			this.btn_paste_spec.UseVisualStyleBackColor = true;
+			//
+			// btn_do_lastspec
+			//
+			this.btn_do_lastspec.Location = new System.Drawing.Point(482, 172);
+			this.btn_do_lastspec.Name = "btn_do_lastspec";
+			this.btn_do_lastspec.Size = new System.Drawing.Size(88, 28);
+			this.btn_do_lastspec.TabIndex = 17;
+			this.btn_do_lastspec.UseVisualStyleBackColor = true;
+			//
+			// btn_setspec
+			//
+			this.btn_setspec.Location = new System.Drawing.Point(576, 172);
+			this.btn_setspec.Name = "btn_setspec";
+			this.btn_setspec.Size = new System.Drawing.Size(88, 28);
+			this.btn_setspec.TabIndex = 18;
+			this.btn_setspec.UseVisualStyleBackColor = true;
+			//
+			// pnl_contentslist
+			//
+			this.pnl_contentslist.Location = new System.Drawing.Point(12, 206);
+			this.pnl_contentslist.Name = "pnl_contentslist";
+			this.pnl_contentslist.Size = new System.Drawing.Size(200, 120);
+			//
+			// c1fg_contents
+			//
+			this.c1fg_contents.Location = new System.Drawing.Point(218, 206);
+			this.c1fg_contents.Name = "c1fg_contents";
+			this.c1fg_contents.Size = new System.Drawing.Size(400, 200);
+			this.c1fg_contents.TabIndex = 20;
+			//
+			// pnl_contents_disptype
+			//
+			this.pnl_contents_disptype.Location = new System.Drawing.Point(12, 412);
+			this.pnl_contents_disptype.Name = "pnl_contents_disptype";
+			this.pnl_contents_disptype.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_ryokin_disp_type
+			//
+			this.lbl_ryokin_disp_type.Location = new System.Drawing.Point(218, 412);
+			this.lbl_ryokin_disp_type.Name = "lbl_ryokin_disp_type";
+			this.lbl_ryokin_disp_type.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_ryokin_disp_type
+			//
+			this.btn_ryokin_disp_type.Location = new System.Drawing.Point(324, 412);
+			this.btn_ryokin_disp_type.Name = "btn_ryokin_disp_type";
+			this.btn_ryokin_disp_type.Size = new System.Drawing.Size(88, 28);
+			this.btn_ryokin_disp_type.TabIndex = 23;
+			this.btn_ryokin_disp_type.UseVisualStyleBackColor = true;
+			//
+			// rbtn_disp_both
+			//
+			this.rbtn_disp_both.Location = new System.Drawing.Point(418, 412);
+			this.rbtn_disp_both.Name = "rbtn_disp_both";
+			this.rbtn_disp_both.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_disp_both.TabIndex = 24;
+			this.rbtn_disp_both.UseVisualStyleBackColor = true;
+			//
+			// rbtn_disp_supplement
+			//
+			this.rbtn_disp_supplement.Location = new System.Drawing.Point(544, 412);
+			this.rbtn_disp_supplement.Name = "rbtn_disp_supplement";
+			this.rbtn_disp_supplement.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_disp_supplement.TabIndex = 25;
+			this.rbtn_disp_supplement.UseVisualStyleBackColor = true;
+			//
+			// rbtn_disp_normal
+			//
+			this.rbtn_disp_normal.Location = new System.Drawing.Point(670, 412);
+			this.rbtn_disp_normal.Name = "rbtn_disp_normal";
+			this.rbtn_disp_normal.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_disp_normal.TabIndex = 26;
+			this.rbtn_disp_normal.UseVisualStyleBackColor = true;
+			//
+			// pnl_set_contents
+			//
+			this.pnl_set_contents.Location = new System.Drawing.Point(12, 538);
+			this.pnl_set_contents.Name = "pnl_set_contents";
+			this.pnl_set_contents.Size = new System.Drawing.Size(200, 120);
+			//
+			// c1fg_specset
+			//
+			this.c1fg_specset.Location = new System.Drawing.Point(218, 538);
+			this.c1fg_specset.Name = "c1fg_specset";
+			this.c1fg_specset.Size = new System.Drawing.Size(400, 200);
+			this.c1fg_specset.TabIndex = 28;
+			//
+			// Panel4
+			//
+			this.Panel4.Location = new System.Drawing.Point(12, 744);
+			this.Panel4.Name = "Panel4";
+			this.Panel4.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_discount
+			//
+			this.pnl_discount.Location = new System.Drawing.Point(218, 744);
+			this.pnl_discount.Name = "pnl_discount";
+			this.pnl_discount.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label57
+			//
+			this.Label57.Location = new System.Drawing.Point(424, 744);
+			this.Label57.Name = "Label57";
+			this.Label57.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_discount_by_spec
+			//
+			this.tbx_discount_by_spec.Location = new System.Drawing.Point(530, 744);
+			this.tbx_discount_by_spec.Name = "tbx_discount_by_spec";
+			this.tbx_discount_by_spec.Size = new System.Drawing.Size(160, 23);
+			this.tbx_discount_by_spec.TabIndex = 32;
+			//
+			// btn_change_discount_by_spec
+			//
+			this.btn_change_discount_by_spec.Location = new System.Drawing.Point(696, 744);
+			this.btn_change_discount_by_spec.Name = "btn_change_discount_by_spec";
+			this.btn_change_discount_by_spec.Size = new System.Drawing.Size(88, 28);
+			this.btn_change_discount_by_spec.TabIndex = 33;
+			this.btn_change_discount_by_spec.UseVisualStyleBackColor = true;
+			//
+			// FlowLayoutPanel1
+			//
+			this.FlowLayoutPanel1.Location = new System.Drawing.Point(12, 870);
+			this.FlowLayoutPanel1.Name = "FlowLayoutPanel1";
+			this.FlowLayoutPanel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_diagnosis_anicom_ipet
+			//
+			this.pnl_diagnosis_anicom_ipet.Location = new System.Drawing.Point(218, 870);
+			this.pnl_diagnosis_anicom_ipet.Name = "pnl_diagnosis_anicom_ipet";
+			this.pnl_diagnosis_anicom_ipet.Size = new System.Drawing.Size(200, 120);
+			//
+			// GroupBox13
+			//
+			this.GroupBox13.Location = new System.Drawing.Point(424, 870);
+			this.GroupBox13.Name = "GroupBox13";
+			this.GroupBox13.Size = new System.Drawing.Size(200, 120);
+			this.GroupBox13.TabStop = false;
+			//
+			// btn_diagnosis
+			//
+			this.btn_diagnosis.Location = new System.Drawing.Point(630, 870);
+			this.btn_diagnosis.Name = "btn_diagnosis";
+			this.btn_diagnosis.Size = new System.Drawing.Size(88, 28);
+			this.btn_diagnosis.TabIndex = 37;
+			this.btn_diagnosis.UseVisualStyleBackColor = true;
+			//
+			// tbx_diagnosis2_anicom_ipet
+			//
+			this.tbx_diagnosis2_anicom_ipet.Location = new System.Drawing.Point(12, 996);
+			this.tbx_diagnosis2_anicom_ipet.Name = "tbx_diagnosis2_anicom_ipet";
+			this.tbx_diagnosis2_anicom_ipet.Size = new System.Drawing.Size(160, 23);
+			this.tbx_diagnosis2_anicom_ipet.TabIndex = 38;
+			//
+			// tbx_diagnosis1_anicom_ipet
+			//
+			this.tbx_diagnosis1_anicom_ipet.Location = new System.Drawing.Point(178, 996);
+			this.tbx_diagnosis1_anicom_ipet.Name = "tbx_diagnosis1_anicom_ipet";
+			this.tbx_diagnosis1_anicom_ipet.Size = new System.Drawing.Size(160, 23);
+			this.tbx_diagnosis1_anicom_ipet.TabIndex = 39;
+			//
+			// pnl_spec_detail
+			//
+			this.pnl_spec_detail.Location = new System.Drawing.Point(344, 996);
+			this.pnl_spec_detail.Name = "pnl_spec_detail";
+			this.pnl_spec_detail.Size = new System.Drawing.Size(200, 120);
+			//
+			// c1fg_spec_detail
+			//
+			this.c1fg_spec_detail.Location = new System.Drawing.Point(12, 1122);
+			this.c1fg_spec_detail.Name = "c1fg_spec_detail";
+			this.c1fg_spec_detail.Size = new System.Drawing.Size(400, 200);
+			this.c1fg_spec_detail.TabIndex = 41;
+			//
+			// Panel5
+			//
+			this.Panel5.Location = new System.Drawing.Point(418, 1122);
+			this.Panel5.Name = "Panel5";
+			this.Panel5.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_detaillist_subtotal
+			//
+			this.lbl_detaillist_subtotal.Location = new System.Drawing.Point(624, 1122);
+			this.lbl_detaillist_subtotal.Name = "lbl_detaillist_subtotal";
+			this.lbl_detaillist_subtotal.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label9
+			//
+			this.Label9.Location = new System.Drawing.Point(12, 1328);
+			this.Label9.Name = "Label9";
+			this.Label9.Size = new System.Drawing.Size(100, 20);
+			//
+			// Panel3
+			//
+			this.Panel3.Location = new System.Drawing.Point(118, 1328);
+			this.Panel3.Name = "Panel3";
+			this.Panel3.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_detaillist_count
+			//
+			this.lbl_detaillist_count.Location = new System.Drawing.Point(324, 1328);
+			this.lbl_detaillist_count.Name = "lbl_detaillist_count";
+			this.lbl_detaillist_count.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label13
+			//
+			this.Label13.Location = new System.Drawing.Point(430, 1328);
+			this.Label13.Name = "Label13";
+			this.Label13.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_del_select
+			//
+			this.btn_del_select.Location = new System.Drawing.Point(536, 1328);
+			this.btn_del_select.Name = "btn_del_select";
+			this.btn_del_select.Size = new System.Drawing.Size(88, 28);
+			this.btn_del_select.TabIndex = 48;
+			this.btn_del_select.Text = "削除";
+			this.btn_del_select.UseVisualStyleBackColor = true;
+			//
+			// btn_del_all
+			//
+			this.btn_del_all.Location = new System.Drawing.Point(630, 1328);
+			this.btn_del_all.Name = "btn_del_all";
+			this.btn_del_all.Size = new System.Drawing.Size(88, 28);
+			this.btn_del_all.TabIndex = 49;
+			this.btn_del_all.Text = "削除";
+			this.btn_del_all.UseVisualStyleBackColor = true;
+			//
+			// btn_do_last_diag_anicom_ipet
+			//
+			this.btn_do_last_diag_anicom_ipet.Location = new System.Drawing.Point(12, 1454);
+			this.btn_do_last_diag_anicom_ipet.Name = "btn_do_last_diag_anicom_ipet";
+			this.btn_do_last_diag_anicom_ipet.Size = new System.Drawing.Size(88, 28);
+			this.btn_do_last_diag_anicom_ipet.TabIndex = 50;
+			this.btn_do_last_diag_anicom_ipet.UseVisualStyleBackColor = true;
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(106, 1454);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(212, 1454);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(318, 1454);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// gbx_ins
+			//
+			this.gbx_ins.Location = new System.Drawing.Point(424, 1454);
+			this.gbx_ins.Name = "gbx_ins";
+			this.gbx_ins.Size = new System.Drawing.Size(200, 120);
+			this.gbx_ins.TabStop = false;
+			//
+			// lbl_ins_msg
+			//
+			this.lbl_ins_msg.Location = new System.Drawing.Point(630, 1454);
+			this.lbl_ins_msg.Name = "lbl_ins_msg";
+			this.lbl_ins_msg.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label8
+			//
+			this.Label8.Location = new System.Drawing.Point(12, 1580);
+			this.Label8.Name = "Label8";
+			this.Label8.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label5
+			//
+			this.Label5.Location = new System.Drawing.Point(118, 1580);
+			this.Label5.Name = "Label5";
+			this.Label5.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(224, 1580);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_ins_limitdate
+			//
+			this.lbl_ins_limitdate.Location = new System.Drawing.Point(330, 1580);
+			this.lbl_ins_limitdate.Name = "lbl_ins_limitdate";
+			this.lbl_ins_limitdate.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_ins_no
+			//
+			this.lbl_ins_no.Location = new System.Drawing.Point(436, 1580);
+			this.lbl_ins_no.Name = "lbl_ins_no";
+			this.lbl_ins_no.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_ins_corpname
+			//
+			this.lbl_ins_corpname.Location = new System.Drawing.Point(542, 1580);
+			this.lbl_ins_corpname.Name = "lbl_ins_corpname";
+			this.lbl_ins_corpname.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label15
+			//
+			this.Label15.Location = new System.Drawing.Point(648, 1580);
+			this.Label15.Name = "Label15";
+			this.Label15.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_pet_name
+			//
+			this.lbl_pet_name.Location = new System.Drawing.Point(12, 1606);
+			this.lbl_pet_name.Name = "lbl_pet_name";
+			this.lbl_pet_name.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vet_name
+			//
+			this.lbl_vet_name.Location = new System.Drawing.Point(118, 1606);
+			this.lbl_vet_name.Name = "lbl_vet_name";
+			this.lbl_vet_name.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_consult_date
+			//
+			this.lbl_consult_date.Location = new System.Drawing.Point(224, 1606);
+			this.lbl_consult_date.Name = "lbl_consult_date";
+			this.lbl_consult_date.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label16
+			//
+			this.Label16.Location = new System.Drawing.Point(330, 1606);
+			this.Label16.Name = "Label16";
+			this.Label16.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label17
+			//
+			this.Label17.Location = new System.Drawing.Point(436, 1606);
+			this.Label17.Name = "Label17";
+			this.Label17.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label19
+			//
+			this.Label19.Location = new System.Drawing.Point(542, 1606);
+			this.Label19.Name = "Label19";
+			this.Label19.Size = new System.Drawing.Size(100, 20);
+			//
+			// pbx_discount_by_pet
+			//
+			this.pbx_discount_by_pet.Location = new System.Drawing.Point(648, 1606);
+			this.pbx_discount_by_pet.Name = "pbx_discount_by_pet";
+			this.pbx_discount_by_pet.Size = new System.Drawing.Size(100, 100);
+			this.pbx_discount_by_pet.TabStop = false;
+			//
+			// Label20
+			//
+			this.Label20.Location = new System.Drawing.Point(12, 1712);
+			this.Label20.Name = "Label20";
+			this.Label20.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label21
+			//
+			this.Label21.Location = new System.Drawing.Point(118, 1712);
+			this.Label21.Name = "Label21";
+			this.Label21.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_karte_no
+			//
+			this.lbl_karte_no.Location = new System.Drawing.Point(224, 1712);
+			this.lbl_karte_no.Name = "lbl_karte_no";
+			this.lbl_karte_no.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_diagnosis_pf
+			//
+			this.pnl_diagnosis_pf.Location = new System.Drawing.Point(330, 1712);
+			this.pnl_diagnosis_pf.Name = "pnl_diagnosis_pf";
+			this.pnl_diagnosis_pf.Size = new System.Drawing.Size(200, 120);
+			//
+			// GroupBox4
+			//
+			this.GroupBox4.Location = new System.Drawing.Point(536, 1712);
+			this.GroupBox4.Name = "GroupBox4";
+			this.GroupBox4.Size = new System.Drawing.Size(200, 120);
+			this.GroupBox4.TabStop = false;
+			//
+			// btn_do_last_diag2_pf
+			//
+			this.btn_do_last_diag2_pf.Location = new System.Drawing.Point(12, 1838);
+			this.btn_do_last_diag2_pf.Name = "btn_do_last_diag2_pf";
+			this.btn_do_last_diag2_pf.Size = new System.Drawing.Size(88, 28);
+			this.btn_do_last_diag2_pf.TabIndex = 75;
+			this.btn_do_last_diag2_pf.UseVisualStyleBackColor = true;
+			//
+			// tbx_diagnosis2_pf
+			//
+			this.tbx_diagnosis2_pf.Location = new System.Drawing.Point(106, 1838);
+			this.tbx_diagnosis2_pf.Name = "tbx_diagnosis2_pf";
+			this.tbx_diagnosis2_pf.Size = new System.Drawing.Size(160, 23);
+			this.tbx_diagnosis2_pf.TabIndex = 76;
+			//
+			// btn_set_today2
+			//
+			this.btn_set_today2.Location = new System.Drawing.Point(272, 1838);
+			this.btn_set_today2.Name = "btn_set_today2";
+			this.btn_set_today2.Size = new System.Drawing.Size(88, 28);
+			this.btn_set_today2.TabIndex = 77;
+			this.btn_set_today2.Text = "設定";
+			this.btn_set_today2.UseVisualStyleBackColor = true;
+			//
+			// btn_set_yesterday2
+			//
+			this.btn_set_yesterday2.Location = new System.Drawing.Point(366, 1838);
+			this.btn_set_yesterday2.Name = "btn_set_yesterday2";
+			this.btn_set_yesterday2.Size = new System.Drawing.Size(88, 28);
+			this.btn_set_yesterday2.TabIndex = 78;
+			this.btn_set_yesterday2.Text = "設定";
+			this.btn_set_yesterday2.UseVisualStyleBackColor = true;
+			//
+			// btn_diagnosis2_pf
+			//
+			this.btn_diagnosis2_pf.Location = new System.Drawing.Point(460, 1838);
+			this.btn_diagnosis2_pf.Name = "btn_diagnosis2_pf";
+			this.btn_diagnosis2_pf.Size = new System.Drawing.Size(88, 28);
+			this.btn_diagnosis2_pf.TabIndex = 79;
+			this.btn_diagnosis2_pf.UseVisualStyleBackColor = true;
+			//
+			// btn_onsetdate2_calender
+			//
+			this.btn_onsetdate2_calender.Location = new System.Drawing.Point(554, 1838);
+			this.btn_onsetdate2_calender.Name = "btn_onsetdate2_calender";
+			this.btn_onsetdate2_calender.Size = new System.Drawing.Size(88, 28);
+			this.btn_onsetdate2_calender.TabIndex = 80;
+			this.btn_onsetdate2_calender.UseVisualStyleBackColor = true;
+			//
+			// Label10
+			//
+			this.Label10.Location = new System.Drawing.Point(648, 1838);
+			this.Label10.Name = "Label10";
+			this.Label10.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label12
+			//
+			this.Label12.Location = new System.Drawing.Point(12, 1872);
+			this.Label12.Name = "Label12";
+			this.Label12.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_onsetdate2_pf
+			//
+			this.tbx_onsetdate2_pf.Location = new System.Drawing.Point(118, 1872);
+			this.tbx_onsetdate2_pf.Name = "tbx_onsetdate2_pf";
+			this.tbx_onsetdate2_pf.Size = new System.Drawing.Size(160, 23);
+			this.tbx_onsetdate2_pf.TabIndex = 83;
+			//
+			// GroupBox3
+			//
+			this.GroupBox3.Location = new System.Drawing.Point(284, 1872);
+			this.GroupBox3.Name = "GroupBox3";
+			this.GroupBox3.Size = new System.Drawing.Size(200, 120);
+			this.GroupBox3.TabStop = false;
+			//
+			// btn_do_last_diag1_pf
+			//
+			this.btn_do_last_diag1_pf.Location = new System.Drawing.Point(490, 1872);
+			this.btn_do_last_diag1_pf.Name = "btn_do_last_diag1_pf";
+			this.btn_do_last_diag1_pf.Size = new System.Drawing.Size(88, 28);
+			this.btn_do_last_diag1_pf.TabIndex = 85;
+			this.btn_do_last_diag1_pf.UseVisualStyleBackColor = true;
+			//
+			// tbx_diagnosis1_pf
+			//
+			this.tbx_diagnosis1_pf.Location = new System.Drawing.Point(584, 1872);
+			this.tbx_diagnosis1_pf.Name = "tbx_diagnosis1_pf";
+			this.tbx_diagnosis1_pf.Size = new System.Drawing.Size(160, 23);
+			this.tbx_diagnosis1_pf.TabIndex = 86;
+			//
+			// btn_set_today1
+			//
+			this.btn_set_today1.Location = new System.Drawing.Point(12, 1998);
+			this.btn_set_today1.Name = "btn_set_today1";
+			this.btn_set_today1.Size = new System.Drawing.Size(88, 28);
+			this.btn_set_today1.TabIndex = 87;
+			this.btn_set_today1.Text = "設定";
+			this.btn_set_today1.UseVisualStyleBackColor = true;
+			//
+			// btn_set_yesterday1
+			//
+			this.btn_set_yesterday1.Location = new System.Drawing.Point(106, 1998);
+			this.btn_set_yesterday1.Name = "btn_set_yesterday1";
+			this.btn_set_yesterday1.Size = new System.Drawing.Size(88, 28);
+			this.btn_set_yesterday1.TabIndex = 88;
+			this.btn_set_yesterday1.Text = "設定";
+			this.btn_set_yesterday1.UseVisualStyleBackColor = true;
+			//
+			// btn_diagnosis1_pf
+			//
+			this.btn_diagnosis1_pf.Location = new System.Drawing.Point(200, 1998);
+			this.btn_diagnosis1_pf.Name = "btn_diagnosis1_pf";
+			this.btn_diagnosis1_pf.Size = new System.Drawing.Size(88, 28);
+			this.btn_diagnosis1_pf.TabIndex = 89;
+			this.btn_diagnosis1_pf.UseVisualStyleBackColor = true;
+			//
+			// btn_onsetdate1_calender
+			//
+			this.btn_onsetdate1_calender.Location = new System.Drawing.Point(294, 1998);
+			this.btn_onsetdate1_calender.Name = "btn_onsetdate1_calender";
+			this.btn_onsetdate1_calender.Size = new System.Drawing.Size(88, 28);
+			this.btn_onsetdate1_calender.TabIndex = 90;
+			this.btn_onsetdate1_calender.UseVisualStyleBackColor = true;
+			//
+			// Label14
+			//
+			this.Label14.Location = new System.Drawing.Point(388, 1998);
+			this.Label14.Name = "Label14";
+			this.Label14.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label22
+			//
+			this.Label22.Location = new System.Drawing.Point(494, 1998);
+			this.Label22.Name = "Label22";
+			this.Label22.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_onsetdate1_pf
+			//
+			this.tbx_onsetdate1_pf.Location = new System.Drawing.Point(600, 1998);
+			this.tbx_onsetdate1_pf.Name = "tbx_onsetdate1_pf";
+			this.tbx_onsetdate1_pf.Size = new System.Drawing.Size(160, 23);
+			this.tbx_onsetdate1_pf.TabIndex = 93;
+			//
+			// pnl_DEBUG_ins
+			//
+			this.pnl_DEBUG_ins.Location = new System.Drawing.Point(12, 2032);
+			this.pnl_DEBUG_ins.Name = "pnl_DEBUG_ins";
+			this.pnl_DEBUG_ins.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label6
+			//
+			this.Label6.Location = new System.Drawing.Point(218, 2032);
+			this.Label6.Name = "Label6";
+			this.Label6.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_DEBUG_ins_calc
+			//
+			this.btn_DEBUG_ins_calc.Location = new System.Drawing.Point(324, 2032);
+			this.btn_DEBUG_ins_calc.Name = "btn_DEBUG_ins_calc";
+			this.btn_DEBUG_ins_calc.Size = new System.Drawing.Size(88, 28);
+			this.btn_DEBUG_ins_calc.TabIndex = 96;
+			this.btn_DEBUG_ins_calc.UseVisualStyleBackColor = true;
+			//
+			// lbl_DEBUG_inspayment
+			//
+			this.lbl_DEBUG_inspayment.Location = new System.Drawing.Point(418, 2032);
+			this.lbl_DEBUG_inspayment.Name = "lbl_DEBUG_inspayment";
+			this.lbl_DEBUG_inspayment.Size = new System.Drawing.Size(100, 20);
+			//
+			// cbx_p2_ins_op
+			//
+			this.cbx_p2_ins_op.Location = new System.Drawing.Point(524, 2032);
+			this.cbx_p2_ins_op.Name = "cbx_p2_ins_op";
+			this.cbx_p2_ins_op.Size = new System.Drawing.Size(120, 20);
+			this.cbx_p2_ins_op.TabIndex = 98;
+			this.cbx_p2_ins_op.UseVisualStyleBackColor = true;
+			//
+			// pnl_p2_ins_setting_inpatient_count
+			//
+			this.pnl_p2_ins_setting_inpatient_count.Location = new System.Drawing.Point(12, 2158);
+			this.pnl_p2_ins_setting_inpatient_count.Name = "pnl_p2_ins_setting_inpatient_count";
+			this.pnl_p2_ins_setting_inpatient_count.Size = new System.Drawing.Size(200, 120);
+			//
+			// updown_p2_ins_inpatient_count
+			//
+			this.updown_p2_ins_inpatient_count.Location = new System.Drawing.Point(218, 2158);
+			this.updown_p2_ins_inpatient_count.Name = "updown_p2_ins_inpatient_count";
+			this.updown_p2_ins_inpatient_count.Size = new System.Drawing.Size(80, 23);
+			this.updown_p2_ins_inpatient_count.TabIndex = 100;
+			//
+			// Label23
+			//
+			this.Label23.Location = new System.Drawing.Point(304, 2158);
+			this.Label23.Name = "Label23";
+			this.Label23.Size = new System.Drawing.Size(100, 20);
+			//
+			// rbtn_p2_ins_outpatient
+			//
+			this.rbtn_p2_ins_outpatient.Location = new System.Drawing.Point(410, 2158);
+			this.rbtn_p2_ins_outpatient.Name = "rbtn_p2_ins_outpatient";
+			this.rbtn_p2_ins_outpatient.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_p2_ins_outpatient.TabIndex = 102;
+			this.rbtn_p2_ins_outpatient.UseVisualStyleBackColor = true;
+			//
+			// rbtn_p2_ins_inpatient
+			//
+			this.rbtn_p2_ins_inpatient.Location = new System.Drawing.Point(536, 2158);
+			this.rbtn_p2_ins_inpatient.Name = "rbtn_p2_ins_inpatient";
+			this.rbtn_p2_ins_inpatient.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_p2_ins_inpatient.TabIndex = 103;
+			this.rbtn_p2_ins_inpatient.UseVisualStyleBackColor = true;
+			//
+			// btn_copy_spec_detail
+			//
+			this.btn_copy_spec_detail.Location = new System.Drawing.Point(662, 2158);
+			this.btn_copy_spec_detail.Name = "btn_copy_spec_detail";
+			this.btn_copy_spec_detail.Size = new System.Drawing.Size(88, 28);
+			this.btn_copy_spec_detail.TabIndex = 104;
+			this.btn_copy_spec_detail.Text = "コピー";
+			this.btn_copy_spec_detail.UseVisualStyleBackColor = true;
+			//
+			// btn_sort_spec_detail
+			//
+			this.btn_sort_spec_detail.Location = new System.Drawing.Point(12, 2284);
+			this.btn_sort_spec_detail.Name = "btn_sort_spec_detail";
+			this.btn_sort_spec_detail.Size = new System.Drawing.Size(88, 28);
+			this.btn_sort_spec_detail.TabIndex = 105;
+			this.btn_sort_spec_detail.UseVisualStyleBackColor = true;
+			//
+			// DialogEkarteAccont
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 2324);
+			this.Controls.Add(this.btn_sort_spec_detail);
+			this.Controls.Add(this.btn_copy_spec_detail);
+			this.Controls.Add(this.rbtn_p2_ins_inpatient);
+			this.Controls.Add(this.rbtn_p2_ins_outpatient);
+			this.Controls.Add(this.Label23);
+			this.Controls.Add(this.updown_p2_ins_inpatient_count);
+			this.Controls.Add(this.pnl_p2_ins_setting_inpatient_count);
+			this.Controls.Add(this.cbx_p2_ins_op);
+			this.Controls.Add(this.lbl_DEBUG_inspayment);
+			this.Controls.Add(this.btn_DEBUG_ins_calc);
+			this.Controls.Add(this.Label6);
+			this.Controls.Add(this.pnl_DEBUG_ins);
+			this.Controls.Add(this.tbx_onsetdate1_pf);
+			this.Controls.Add(this.Label22);
+			this.Controls.Add(this.Label14);
+			this.Controls.Add(this.btn_onsetdate1_calender);
+			this.Controls.Add(this.btn_diagnosis1_pf);
+			this.Controls.Add(this.btn_set_yesterday1);
+			this.Controls.Add(this.btn_set_today1);
+			this.Controls.Add(this.tbx_diagnosis1_pf);
+			this.Controls.Add(this.btn_do_last_diag1_pf);
+			this.Controls.Add(this.GroupBox3);
+			this.Controls.Add(this.tbx_onsetdate2_pf);
+			this.Controls.Add(this.Label12);
+			this.Controls.Add(this.Label10);
+			this.Controls.Add(this.btn_onsetdate2_calender);
+			this.Controls.Add(this.btn_diagnosis2_pf);
+			this.Controls.Add(this.btn_set_yesterday2);
+			this.Controls.Add(this.btn_set_today2);
+			this.Controls.Add(this.tbx_diagnosis2_pf);
+			this.Controls.Add(this.btn_do_last_diag2_pf);
+			this.Controls.Add(this.GroupBox4);
+			this.Controls.Add(this.pnl_diagnosis_pf);
+			this.Controls.Add(this.lbl_karte_no);
+			this.Controls.Add(this.Label21);
+			this.Controls.Add(this.Label20);
+			this.Controls.Add(this.pbx_discount_by_pet);
+			this.Controls.Add(this.Label19);
+			this.Controls.Add(this.Label17);
+			this.Controls.Add(this.Label16);
+			this.Controls.Add(this.lbl_consult_date);
+			this.Controls.Add(this.lbl_vet_name);
+			this.Controls.Add(this.lbl_pet_name);
+			this.Controls.Add(this.Label15);
+			this.Controls.Add(this.lbl_ins_corpname);
+			this.Controls.Add(this.lbl_ins_no);
+			this.Controls.Add(this.lbl_ins_limitdate);
+			this.Controls.Add(this.Label4);
+			this.Controls.Add(this.Label5);
+			this.Controls.Add(this.Label8);
+			this.Controls.Add(this.lbl_ins_msg);
+			this.Controls.Add(this.gbx_ins);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.btn_do_last_diag_anicom_ipet);
+			this.Controls.Add(this.btn_del_all);
+			this.Controls.Add(this.btn_del_select);
+			this.Controls.Add(this.Label13);
+			this.Controls.Add(this.lbl_detaillist_count);
+			this.Controls.Add(this.Panel3);
+			this.Controls.Add(this.Label9);
+			this.Controls.Add(this.lbl_detaillist_subtotal);
+			this.Controls.Add(this.Panel5);
+			this.Controls.Add(this.c1fg_spec_detail);
+			this.Controls.Add(this.pnl_spec_detail);
+			this.Controls.Add(this.tbx_diagnosis1_anicom_ipet);
+			this.Controls.Add(this.tbx_diagnosis2_anicom_ipet);
+			this.Controls.Add(this.btn_diagnosis);
+			this.Controls.Add(this.GroupBox13);
+			this.Controls.Add(this.pnl_diagnosis_anicom_ipet);
+			this.Controls.Add(this.FlowLayoutPanel1);
+			this.Controls.Add(this.btn_change_discount_by_spec);
+			this.Controls.Add(this.tbx_discount_by_spec);
+			this.Controls.Add(this.Label57);
+			this.Controls.Add(this.pnl_discount);
+			this.Controls.Add(this.Panel4);
+			this.Controls.Add(this.c1fg_specset);
+			this.Controls.Add(this.pnl_set_contents);
+			this.Controls.Add(this.rbtn_disp_normal);
+			this.Controls.Add(this.rbtn_disp_supplement);
+			this.Controls.Add(this.rbtn_disp_both);
+			this.Controls.Add(this.btn_ryokin_disp_type);
+			this.Controls.Add(this.lbl_ryokin_disp_type);
+			this.Controls.Add(this.pnl_contents_disptype);
+			this.Controls.Add(this.c1fg_contents);
+			this.Controls.Add(this.pnl_contentslist);
+			this.Controls.Add(this.btn_setspec);
+			this.Controls.Add(this.btn_do_lastspec);
+			this.Controls.Add(this.btn_paste_spec);
+			this.Controls.Add(this.dbtn_consult_category1);
+			this.Controls.Add(this.dbtn_consult_category2);
+			this.Controls.Add(this.dbtn_consult_category3);
+			this.Controls.Add(this.dbtn_consult_category4);
+			this.Controls.Add(this.dbtn_consult_category5);
+			this.Controls.Add(this.dbtn_consult_category6);
+			this.Controls.Add(this.dbtn_consult_category7);
+			this.Controls.Add(this.dbtn_consult_category8);
+			this.Controls.Add(this.Label7);
+			this.Controls.Add(this.tbx_search);
+			this.Controls.Add(this.Label11);
+			this.Controls.Add(this.Label18);
+			this.Controls.Add(this.Panel1);
+			this.Controls.Add(this.btn_ok);
+			this.Controls.Add(this.btn_close);
+			this.Controls.Add(this.pnl_btns);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogEkarteAccont";
+			this.pnl_btns.ResumeLayout(false);
+			this.Panel1.ResumeLayout(false);
+			this.pnl_contentslist.ResumeLayout(false);
+			this.pnl_contents_disptype.ResumeLayout(false);
+			this.pnl_set_contents.ResumeLayout(false);
+			this.Panel4.ResumeLayout(false);
+			this.pnl_discount.ResumeLayout(false);
+			this.FlowLayoutPanel1.ResumeLayout(false);
+			this.pnl_diagnosis_anicom_ipet.ResumeLayout(false);
+			this.GroupBox13.ResumeLayout(false);
+			this.pnl_spec_detail.ResumeLayout(false);
+			this.Panel5.ResumeLayout(false);
+			this.Panel3.ResumeLayout(false);
+			this.gbx_ins.ResumeLayout(false);
+			this.pnl_diagnosis_pf.ResumeLayout(false);
+			this.GroupBox4.ResumeLayout(false);
+			this.GroupBox3.ResumeLayout(false);
+			this.pnl_DEBUG_ins.ResumeLayout(false);
+			this.pnl_p2_ins_setting_inpatient_count.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

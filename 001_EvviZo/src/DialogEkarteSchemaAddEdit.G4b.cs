@@ -1,0 +1,981 @@
+using Microsoft.VisualBasic;
+using C1.Win.C1Command;
+using Microsoft.VisualBasic.CompilerServices;
+using C1.Win.C1FlexGrid;
+using Newtone.ImageKit;
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Drawing;
+using System.IO;
+using System.Runtime.CompilerServices;
+using System.Text;
+using System.Windows.Forms;
+using System.ComponentModel;
+using System.Diagnostics;
+
+namespace EvviZo
+{
+	public partial class DialogEkarteSchemaAddEdit
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.components = new System.ComponentModel.Container();
+			this.Panel2 = new Panel();
+			this.btn_p1_cancel = new Button();
+			this.btn_p1_next = new Button();
+			this.btn_p1_user_img_add = new Button();
+			this.lbl_p1_thumbnail_title = new Label();
+			this.pnl_p1_thumbnail = new Panel();
+			this.Label1 = new Label();
+			this.btn_p1_category_all = new Button();
+			this.btn_p1_category_dog = new Button();
+			this.btn_p1_category_cat = new Button();
+			this.btn_p1_category_eyetooth = new Button();
+			this.btn_p1_category_other = new Button();
+			this.btn_p1_category_user = new Button();
+			this.Panel1 = new Panel();
+			this.Label4 = new Label();
+			this.TabControl1 = new TabControl();
+			this.TabPage1 = new TabPage();
+			this.TabPage2 = new TabPage();
+			this.Panel4 = new Panel();
+			this.pnl_annotation = new Panel();
+			this.pnl_annotatoin_buttons = new Panel();
+			this.btn_anno_text = new Button();
+			this.btn_anno_ellipse = new Button();
+			this.btn_anno_arrow = new Button();
+			this.btn_anno_free = new Button();
+			this.btn_anno_select = new Button();
+			this.btn_anno_line = new Button();
+			this.btn_anno_rect = new Button();
+			this.btn_undo_annotation = new Button();
+			this.pnl_textmenu = new Panel();
+			this.btn_textedit = new Button();
+			this.nud_fontsize = new NumericUpDown();
+			this.Panel3 = new Panel();
+			this.rbtn_fontsize_l = new RadioButton();
+			this.rbtn_fontsize_m = new RadioButton();
+			this.rbtn_fontsize_s = new RadioButton();
+			this.cbbx_fontname = new ComboBox();
+			this.cbbx_fontsize = new ComboBox();
+			this.pnl_linemenu = new Panel();
+			this.pnl_arrowangle = new Panel();
+			this.pbx_obtuse = new PictureBox();
+			this.pbx_normal = new PictureBox();
+			this.pbx_acute = new PictureBox();
+			this.pnl_linewidth = new Panel();
+			this.pnl_linewidth12 = new Panel();
+			this.Label18 = new Label();
+			this.pnl_linewidth3 = new Panel();
+			this.Label16 = new Label();
+			this.pnl_linewidth7 = new Panel();
+			this.Label17 = new Label();
+			this.pnl_linewidth20 = new Panel();
+			this.Label19 = new Label();
+			this.Panel15 = new Panel();
+			this.pnl_linecolor = new Panel();
+			this.Label11 = new Label();
+			this.pbx_linecolor = new PictureBox();
+			this.Label20 = new Label();
+			this.pbx_palette_white = new PictureBox();
+			this.pbx_palette_green = new PictureBox();
+			this.pbx_palette_yellow = new PictureBox();
+			this.pbx_palette_black = new PictureBox();
+			this.pbx_palette_blue = new PictureBox();
+			this.pbx_palette_red = new PictureBox();
+			this.pnl_anntatoin_switch = new Panel();
+			this.rbtn_anno_off = new RadioButton();
+			this.rbtn_anno_on = new RadioButton();
+			this.Panel5 = new Panel();
+			this.btn_p2_cancel = new Button();
+			this.btn_p2_add = new Button();
+			this.Button11 = new Button();
+			this.btn_dummy = new Button();
+			this.btn_p2_edit = new Button();
+			this.gbx_DEBUG = new GroupBox();
+			this.Button2 = new Button();
+			this.ImageKit1 = new Newtone.ImageKit.Win.ImageKit();
+			this.ContextMenuStrip1 = new ContextMenuStrip(this.components);
+			this.context_item_movefront = new ToolStripMenuItem();
+			this.context_item_moveforwardone = new ToolStripMenuItem();
+			this.context_item_movebackone = new ToolStripMenuItem();
+			this.context_item_moveback = new ToolStripMenuItem();
+			this.context_item_delete = new ToolStripMenuItem();
+			this.context_item_textsetting = new ToolStripMenuItem();
+			this.VScrollBar1 = new VScrollBar();
+			this.Button1 = new Button();
+			this.lbl_p1_msg_none_user = new Label();
+			this.pnl_med_term = new Panel();
+			this.c1fg_med_term = new C1.Win.C1FlexGrid.C1FlexGrid();
+			this.GroupBox1 = new GroupBox();
+			this.rbtn_med_record = new RadioButton();
+			this.rbtn_diagnosis = new RadioButton();
+			this.rbtn_symptom = new RadioButton();
+			this.rbtn_chf_comp = new RadioButton();
+			this.cbbx_med_term_category = new ComboBox();
+			this.Label3 = new Label();
+			this.Button3 = new Button();
+			this.gbx_DEBUG_99 = new GroupBox();
+			this.Label2 = new Label();
+			this.Button4 = new Button();
+			this.gbx_p1_user_img_add = new GroupBox();
+			this.Label6 = new Label();
+			this.Label7 = new Label();
+			this.lbl_p1_user_img_count = new Label();
+			this.CurrentThumbControl = new Button();
+			this.__pnl_textedit = new Panel();
+			this.__pbx_annotation_color = new PictureBox();
+			this.Panel2.SuspendLayout();
+			this.pnl_p1_thumbnail.SuspendLayout();
+			this.Panel1.SuspendLayout();
+			this.TabControl1.SuspendLayout();
+			this.TabPage1.SuspendLayout();
+			this.TabPage2.SuspendLayout();
+			this.Panel4.SuspendLayout();
+			this.pnl_annotation.SuspendLayout();
+			this.pnl_annotatoin_buttons.SuspendLayout();
+			this.pnl_textmenu.SuspendLayout();
+			this.Panel3.SuspendLayout();
+			this.pnl_linemenu.SuspendLayout();
+			this.pnl_arrowangle.SuspendLayout();
+			this.pnl_linewidth.SuspendLayout();
+			this.pnl_linewidth12.SuspendLayout();
+			this.pnl_linewidth3.SuspendLayout();
+			this.pnl_linewidth7.SuspendLayout();
+			this.pnl_linewidth20.SuspendLayout();
+			this.Panel15.SuspendLayout();
+			this.pnl_linecolor.SuspendLayout();
+			this.pnl_anntatoin_switch.SuspendLayout();
+			this.Panel5.SuspendLayout();
+			this.gbx_DEBUG.SuspendLayout();
+			this.pnl_med_term.SuspendLayout();
+			this.GroupBox1.SuspendLayout();
+			this.gbx_DEBUG_99.SuspendLayout();
+			this.gbx_p1_user_img_add.SuspendLayout();
+			this.__pnl_textedit.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// Panel2
+			//
+			this.Panel2.Location = new System.Drawing.Point(12, 12);
+			this.Panel2.Name = "Panel2";
+			this.Panel2.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_p1_cancel
+			//
+			this.btn_p1_cancel.Location = new System.Drawing.Point(218, 12);
+			this.btn_p1_cancel.Name = "btn_p1_cancel";
+			this.btn_p1_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_cancel.TabIndex = 1;
+			this.btn_p1_cancel.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_next
+			//
+			this.btn_p1_next.Location = new System.Drawing.Point(312, 12);
+			this.btn_p1_next.Name = "btn_p1_next";
+			this.btn_p1_next.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_next.TabIndex = 2;
+			this.btn_p1_next.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_user_img_add
+			//
+			this.btn_p1_user_img_add.Location = new System.Drawing.Point(406, 12);
+			this.btn_p1_user_img_add.Name = "btn_p1_user_img_add";
+			this.btn_p1_user_img_add.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_user_img_add.TabIndex = 3;
+			this.btn_p1_user_img_add.UseVisualStyleBackColor = true;
+			//
+			// lbl_p1_thumbnail_title
+			//
+			this.lbl_p1_thumbnail_title.Location = new System.Drawing.Point(500, 12);
+			this.lbl_p1_thumbnail_title.Name = "lbl_p1_thumbnail_title";
+			this.lbl_p1_thumbnail_title.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_p1_thumbnail
+			//
+			this.pnl_p1_thumbnail.Location = new System.Drawing.Point(12, 138);
+			this.pnl_p1_thumbnail.Name = "pnl_p1_thumbnail";
+			this.pnl_p1_thumbnail.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(218, 138);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_p1_category_all
+			//
+			this.btn_p1_category_all.Location = new System.Drawing.Point(324, 138);
+			this.btn_p1_category_all.Name = "btn_p1_category_all";
+			this.btn_p1_category_all.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_category_all.TabIndex = 7;
+			this.btn_p1_category_all.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_category_dog
+			//
+			this.btn_p1_category_dog.Location = new System.Drawing.Point(418, 138);
+			this.btn_p1_category_dog.Name = "btn_p1_category_dog";
+			this.btn_p1_category_dog.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_category_dog.TabIndex = 8;
+			this.btn_p1_category_dog.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_category_cat
+			//
+			this.btn_p1_category_cat.Location = new System.Drawing.Point(512, 138);
+			this.btn_p1_category_cat.Name = "btn_p1_category_cat";
+			this.btn_p1_category_cat.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_category_cat.TabIndex = 9;
+			this.btn_p1_category_cat.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_category_eyetooth
+			//
+			this.btn_p1_category_eyetooth.Location = new System.Drawing.Point(606, 138);
+			this.btn_p1_category_eyetooth.Name = "btn_p1_category_eyetooth";
+			this.btn_p1_category_eyetooth.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_category_eyetooth.TabIndex = 10;
+			this.btn_p1_category_eyetooth.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_category_other
+			//
+			this.btn_p1_category_other.Location = new System.Drawing.Point(700, 138);
+			this.btn_p1_category_other.Name = "btn_p1_category_other";
+			this.btn_p1_category_other.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_category_other.TabIndex = 11;
+			this.btn_p1_category_other.UseVisualStyleBackColor = true;
+			//
+			// btn_p1_category_user
+			//
+			this.btn_p1_category_user.Location = new System.Drawing.Point(12, 264);
+			this.btn_p1_category_user.Name = "btn_p1_category_user";
+			this.btn_p1_category_user.Size = new System.Drawing.Size(88, 28);
+			this.btn_p1_category_user.TabIndex = 12;
+			this.btn_p1_category_user.UseVisualStyleBackColor = true;
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(106, 264);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(312, 264);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// TabControl1
+			//
+			this.TabControl1.Location = new System.Drawing.Point(12, 390);
+			this.TabControl1.Name = "TabControl1";
+			this.TabControl1.Size = new System.Drawing.Size(780, 300);
+			this.TabControl1.TabIndex = 15;
+			//
+			// TabPage1
+			//
+			this.TabPage1.Name = "TabPage1";
+			//
+			// TabPage2
+			//
+			this.TabPage2.Name = "TabPage2";
+			//
+			// Panel4
+			//
+			this.Panel4.Location = new System.Drawing.Point(12, 696);
+			this.Panel4.Name = "Panel4";
+			this.Panel4.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_annotation
+			//
+			this.pnl_annotation.Location = new System.Drawing.Point(218, 696);
+			this.pnl_annotation.Name = "pnl_annotation";
+			this.pnl_annotation.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_annotatoin_buttons
+			//
+			this.pnl_annotatoin_buttons.Location = new System.Drawing.Point(424, 696);
+			this.pnl_annotatoin_buttons.Name = "pnl_annotatoin_buttons";
+			this.pnl_annotatoin_buttons.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_anno_text
+			//
+			this.btn_anno_text.Location = new System.Drawing.Point(630, 696);
+			this.btn_anno_text.Name = "btn_anno_text";
+			this.btn_anno_text.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_text.TabIndex = 21;
+			this.btn_anno_text.UseVisualStyleBackColor = true;
+			//
+			// btn_anno_ellipse
+			//
+			this.btn_anno_ellipse.Location = new System.Drawing.Point(12, 822);
+			this.btn_anno_ellipse.Name = "btn_anno_ellipse";
+			this.btn_anno_ellipse.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_ellipse.TabIndex = 22;
+			this.btn_anno_ellipse.UseVisualStyleBackColor = true;
+			//
+			// btn_anno_arrow
+			//
+			this.btn_anno_arrow.Location = new System.Drawing.Point(106, 822);
+			this.btn_anno_arrow.Name = "btn_anno_arrow";
+			this.btn_anno_arrow.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_arrow.TabIndex = 23;
+			this.btn_anno_arrow.UseVisualStyleBackColor = true;
+			//
+			// btn_anno_free
+			//
+			this.btn_anno_free.Location = new System.Drawing.Point(200, 822);
+			this.btn_anno_free.Name = "btn_anno_free";
+			this.btn_anno_free.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_free.TabIndex = 24;
+			this.btn_anno_free.UseVisualStyleBackColor = true;
+			//
+			// btn_anno_select
+			//
+			this.btn_anno_select.Location = new System.Drawing.Point(294, 822);
+			this.btn_anno_select.Name = "btn_anno_select";
+			this.btn_anno_select.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_select.TabIndex = 25;
+			this.btn_anno_select.UseVisualStyleBackColor = true;
+			//
+			// btn_anno_line
+			//
+			this.btn_anno_line.Location = new System.Drawing.Point(388, 822);
+			this.btn_anno_line.Name = "btn_anno_line";
+			this.btn_anno_line.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_line.TabIndex = 26;
+			this.btn_anno_line.UseVisualStyleBackColor = true;
+			//
+			// btn_anno_rect
+			//
+			this.btn_anno_rect.Location = new System.Drawing.Point(482, 822);
+			this.btn_anno_rect.Name = "btn_anno_rect";
+			this.btn_anno_rect.Size = new System.Drawing.Size(88, 28);
+			this.btn_anno_rect.TabIndex = 27;
+			this.btn_anno_rect.UseVisualStyleBackColor = true;
+			//
+			// btn_undo_annotation
+			//
+			this.btn_undo_annotation.Location = new System.Drawing.Point(576, 822);
+			this.btn_undo_annotation.Name = "btn_undo_annotation";
+			this.btn_undo_annotation.Size = new System.Drawing.Size(88, 28);
+			this.btn_undo_annotation.TabIndex = 28;
+			this.btn_undo_annotation.UseVisualStyleBackColor = true;
+			//
+			// pnl_textmenu
+			//
+			this.pnl_textmenu.Location = new System.Drawing.Point(12, 856);
+			this.pnl_textmenu.Name = "pnl_textmenu";
+			this.pnl_textmenu.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_textedit
+			//
+			this.btn_textedit.Location = new System.Drawing.Point(218, 856);
+			this.btn_textedit.Name = "btn_textedit";
+			this.btn_textedit.Size = new System.Drawing.Size(88, 28);
+			this.btn_textedit.TabIndex = 30;
+			this.btn_textedit.UseVisualStyleBackColor = true;
+			//
+			// nud_fontsize
+			//
+			this.nud_fontsize.Location = new System.Drawing.Point(312, 856);
+			this.nud_fontsize.Name = "nud_fontsize";
+			this.nud_fontsize.Size = new System.Drawing.Size(80, 23);
+			this.nud_fontsize.TabIndex = 31;
+			//
+			// Panel3
+			//
+			this.Panel3.Location = new System.Drawing.Point(398, 856);
+			this.Panel3.Name = "Panel3";
+			this.Panel3.Size = new System.Drawing.Size(200, 120);
+			//
+			// rbtn_fontsize_l
+			//
+			this.rbtn_fontsize_l.Location = new System.Drawing.Point(604, 856);
+			this.rbtn_fontsize_l.Name = "rbtn_fontsize_l";
+			this.rbtn_fontsize_l.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_fontsize_l.TabIndex = 33;
+			this.rbtn_fontsize_l.UseVisualStyleBackColor = true;
+			//
+			// rbtn_fontsize_m
+			//
+			this.rbtn_fontsize_m.Location = new System.Drawing.Point(12, 982);
+			this.rbtn_fontsize_m.Name = "rbtn_fontsize_m";
+			this.rbtn_fontsize_m.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_fontsize_m.TabIndex = 34;
+			this.rbtn_fontsize_m.UseVisualStyleBackColor = true;
+			//
+			// rbtn_fontsize_s
+			//
+			this.rbtn_fontsize_s.Location = new System.Drawing.Point(138, 982);
+			this.rbtn_fontsize_s.Name = "rbtn_fontsize_s";
+			this.rbtn_fontsize_s.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_fontsize_s.TabIndex = 35;
+			this.rbtn_fontsize_s.UseVisualStyleBackColor = true;
+			//
+			// cbbx_fontname
+			//
+			this.cbbx_fontname.Location = new System.Drawing.Point(264, 982);
+			this.cbbx_fontname.Name = "cbbx_fontname";
+			this.cbbx_fontname.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_fontname.TabIndex = 36;
+			//
+			// cbbx_fontsize
+			//
+			this.cbbx_fontsize.Location = new System.Drawing.Point(430, 982);
+			this.cbbx_fontsize.Name = "cbbx_fontsize";
+			this.cbbx_fontsize.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_fontsize.TabIndex = 37;
+			//
+			// pnl_linemenu
+			//
+			this.pnl_linemenu.Location = new System.Drawing.Point(596, 982);
+			this.pnl_linemenu.Name = "pnl_linemenu";
+			this.pnl_linemenu.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_arrowangle
+			//
+			this.pnl_arrowangle.Location = new System.Drawing.Point(12, 1108);
+			this.pnl_arrowangle.Name = "pnl_arrowangle";
+			this.pnl_arrowangle.Size = new System.Drawing.Size(200, 120);
+			//
+			// pbx_obtuse
+			//
+			this.pbx_obtuse.Location = new System.Drawing.Point(218, 1108);
+			this.pbx_obtuse.Name = "pbx_obtuse";
+			this.pbx_obtuse.Size = new System.Drawing.Size(100, 100);
+			this.pbx_obtuse.TabStop = false;
+			//
+			// pbx_normal
+			//
+			this.pbx_normal.Location = new System.Drawing.Point(324, 1108);
+			this.pbx_normal.Name = "pbx_normal";
+			this.pbx_normal.Size = new System.Drawing.Size(100, 100);
+			this.pbx_normal.TabStop = false;
+			//
+			// pbx_acute
+			//
+			this.pbx_acute.Location = new System.Drawing.Point(430, 1108);
+			this.pbx_acute.Name = "pbx_acute";
+			this.pbx_acute.Size = new System.Drawing.Size(100, 100);
+			this.pbx_acute.TabStop = false;
+			//
+			// pnl_linewidth
+			//
+			this.pnl_linewidth.Location = new System.Drawing.Point(536, 1108);
+			this.pnl_linewidth.Name = "pnl_linewidth";
+			this.pnl_linewidth.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_linewidth12
+			//
+			this.pnl_linewidth12.Location = new System.Drawing.Point(12, 1234);
+			this.pnl_linewidth12.Name = "pnl_linewidth12";
+			this.pnl_linewidth12.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label18
+			//
+			this.Label18.Location = new System.Drawing.Point(218, 1234);
+			this.Label18.Name = "Label18";
+			this.Label18.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_linewidth3
+			//
+			this.pnl_linewidth3.Location = new System.Drawing.Point(324, 1234);
+			this.pnl_linewidth3.Name = "pnl_linewidth3";
+			this.pnl_linewidth3.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label16
+			//
+			this.Label16.Location = new System.Drawing.Point(530, 1234);
+			this.Label16.Name = "Label16";
+			this.Label16.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_linewidth7
+			//
+			this.pnl_linewidth7.Location = new System.Drawing.Point(12, 1360);
+			this.pnl_linewidth7.Name = "pnl_linewidth7";
+			this.pnl_linewidth7.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label17
+			//
+			this.Label17.Location = new System.Drawing.Point(218, 1360);
+			this.Label17.Name = "Label17";
+			this.Label17.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_linewidth20
+			//
+			this.pnl_linewidth20.Location = new System.Drawing.Point(324, 1360);
+			this.pnl_linewidth20.Name = "pnl_linewidth20";
+			this.pnl_linewidth20.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label19
+			//
+			this.Label19.Location = new System.Drawing.Point(530, 1360);
+			this.Label19.Name = "Label19";
+			this.Label19.Size = new System.Drawing.Size(100, 20);
+			//
+			// Panel15
+			//
+			this.Panel15.Location = new System.Drawing.Point(12, 1486);
+			this.Panel15.Name = "Panel15";
+			this.Panel15.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_linecolor
+			//
+			this.pnl_linecolor.Location = new System.Drawing.Point(218, 1486);
+			this.pnl_linecolor.Name = "pnl_linecolor";
+			this.pnl_linecolor.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label11
+			//
+			this.Label11.Location = new System.Drawing.Point(424, 1486);
+			this.Label11.Name = "Label11";
+			this.Label11.Size = new System.Drawing.Size(100, 20);
+			//
+			// pbx_linecolor
+			//
+			this.pbx_linecolor.Location = new System.Drawing.Point(530, 1486);
+			this.pbx_linecolor.Name = "pbx_linecolor";
+			this.pbx_linecolor.Size = new System.Drawing.Size(100, 100);
+			this.pbx_linecolor.TabStop = false;
+			//
+			// Label20
+			//
+			this.Label20.Location = new System.Drawing.Point(636, 1486);
+			this.Label20.Name = "Label20";
+			this.Label20.Size = new System.Drawing.Size(100, 20);
+			//
+			// pbx_palette_white
+			//
+			this.pbx_palette_white.Location = new System.Drawing.Point(12, 1612);
+			this.pbx_palette_white.Name = "pbx_palette_white";
+			this.pbx_palette_white.Size = new System.Drawing.Size(100, 100);
+			this.pbx_palette_white.TabStop = false;
+			//
+			// pbx_palette_green
+			//
+			this.pbx_palette_green.Location = new System.Drawing.Point(118, 1612);
+			this.pbx_palette_green.Name = "pbx_palette_green";
+			this.pbx_palette_green.Size = new System.Drawing.Size(100, 100);
+			this.pbx_palette_green.TabStop = false;
+			//
+			// pbx_palette_yellow
+			//
+			this.pbx_palette_yellow.Location = new System.Drawing.Point(224, 1612);
+			this.pbx_palette_yellow.Name = "pbx_palette_yellow";
+			this.pbx_palette_yellow.Size = new System.Drawing.Size(100, 100);
+			this.pbx_palette_yellow.TabStop = false;
+			//
+			// pbx_palette_black
+			//
+			this.pbx_palette_black.Location = new System.Drawing.Point(330, 1612);
+			this.pbx_palette_black.Name = "pbx_palette_black";
+			this.pbx_palette_black.Size = new System.Drawing.Size(100, 100);
+			this.pbx_palette_black.TabStop = false;
+			//
+			// pbx_palette_blue
+			//
+			this.pbx_palette_blue.Location = new System.Drawing.Point(436, 1612);
+			this.pbx_palette_blue.Name = "pbx_palette_blue";
+			this.pbx_palette_blue.Size = new System.Drawing.Size(100, 100);
+			this.pbx_palette_blue.TabStop = false;
+			//
+			// pbx_palette_red
+			//
+			this.pbx_palette_red.Location = new System.Drawing.Point(542, 1612);
+			this.pbx_palette_red.Name = "pbx_palette_red";
+			this.pbx_palette_red.Size = new System.Drawing.Size(100, 100);
+			this.pbx_palette_red.TabStop = false;
+			//
+			// pnl_anntatoin_switch
+			//
+			this.pnl_anntatoin_switch.Location = new System.Drawing.Point(12, 1718);
+			this.pnl_anntatoin_switch.Name = "pnl_anntatoin_switch";
+			this.pnl_anntatoin_switch.Size = new System.Drawing.Size(200, 120);
+			//
+			// rbtn_anno_off
+			//
+			this.rbtn_anno_off.Location = new System.Drawing.Point(218, 1718);
+			this.rbtn_anno_off.Name = "rbtn_anno_off";
+			this.rbtn_anno_off.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_anno_off.TabIndex = 64;
+			this.rbtn_anno_off.UseVisualStyleBackColor = true;
+			//
+			// rbtn_anno_on
+			//
+			this.rbtn_anno_on.Location = new System.Drawing.Point(344, 1718);
+			this.rbtn_anno_on.Name = "rbtn_anno_on";
+			this.rbtn_anno_on.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_anno_on.TabIndex = 65;
+			this.rbtn_anno_on.UseVisualStyleBackColor = true;
+			//
+			// Panel5
+			//
+			this.Panel5.Location = new System.Drawing.Point(470, 1718);
+			this.Panel5.Name = "Panel5";
+			this.Panel5.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_p2_cancel
+			//
+			this.btn_p2_cancel.Location = new System.Drawing.Point(676, 1718);
+			this.btn_p2_cancel.Name = "btn_p2_cancel";
+			this.btn_p2_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_p2_cancel.TabIndex = 67;
+			this.btn_p2_cancel.UseVisualStyleBackColor = true;
+			//
+			// btn_p2_add
+			//
+			this.btn_p2_add.Location = new System.Drawing.Point(12, 1844);
+			this.btn_p2_add.Name = "btn_p2_add";
+			this.btn_p2_add.Size = new System.Drawing.Size(88, 28);
+			this.btn_p2_add.TabIndex = 68;
+			this.btn_p2_add.UseVisualStyleBackColor = true;
+			//
+			// Button11
+			//
+			this.Button11.Location = new System.Drawing.Point(106, 1844);
+			this.Button11.Name = "Button11";
+			this.Button11.Size = new System.Drawing.Size(88, 28);
+			this.Button11.TabIndex = 69;
+			this.Button11.UseVisualStyleBackColor = true;
+			//
+			// btn_dummy
+			//
+			this.btn_dummy.Location = new System.Drawing.Point(200, 1844);
+			this.btn_dummy.Name = "btn_dummy";
+			this.btn_dummy.Size = new System.Drawing.Size(88, 28);
+			this.btn_dummy.TabIndex = 70;
+			this.btn_dummy.UseVisualStyleBackColor = true;
+			//
+			// btn_p2_edit
+			//
+			this.btn_p2_edit.Location = new System.Drawing.Point(294, 1844);
+			this.btn_p2_edit.Name = "btn_p2_edit";
+			this.btn_p2_edit.Size = new System.Drawing.Size(88, 28);
+			this.btn_p2_edit.TabIndex = 71;
+			this.btn_p2_edit.UseVisualStyleBackColor = true;
+			//
+			// gbx_DEBUG
+			//
+			this.gbx_DEBUG.Location = new System.Drawing.Point(388, 1844);
+			this.gbx_DEBUG.Name = "gbx_DEBUG";
+			this.gbx_DEBUG.Size = new System.Drawing.Size(200, 120);
+			this.gbx_DEBUG.TabStop = false;
+			//
+			// Button2
+			//
+			this.Button2.Location = new System.Drawing.Point(594, 1844);
+			this.Button2.Name = "Button2";
+			this.Button2.Size = new System.Drawing.Size(88, 28);
+			this.Button2.TabIndex = 73;
+			this.Button2.UseVisualStyleBackColor = true;
+			//
+			// ImageKit1
+			//
+			this.ImageKit1.Location = new System.Drawing.Point(12, 1970);
+			this.ImageKit1.Name = "ImageKit1";
+			this.ImageKit1.Size = new System.Drawing.Size(200, 200);
+			this.ImageKit1.TabIndex = 74;
+			//
+			// VScrollBar1
+			//
+			this.VScrollBar1.Location = new System.Drawing.Point(218, 1970);
+			this.VScrollBar1.Name = "VScrollBar1";
+			this.VScrollBar1.Size = new System.Drawing.Size(17, 100);
+			this.VScrollBar1.TabIndex = 75;
+			//
+			// Button1
+			//
+			this.Button1.Location = new System.Drawing.Point(241, 1970);
+			this.Button1.Name = "Button1";
+			this.Button1.Size = new System.Drawing.Size(88, 28);
+			this.Button1.TabIndex = 76;
+			this.Button1.UseVisualStyleBackColor = true;
+			//
+			// lbl_p1_msg_none_user
+			//
+			this.lbl_p1_msg_none_user.Location = new System.Drawing.Point(335, 1970);
+			this.lbl_p1_msg_none_user.Name = "lbl_p1_msg_none_user";
+			this.lbl_p1_msg_none_user.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_med_term
+			//
+			this.pnl_med_term.Location = new System.Drawing.Point(441, 1970);
+			this.pnl_med_term.Name = "pnl_med_term";
+			this.pnl_med_term.Size = new System.Drawing.Size(200, 120);
+			//
+			// c1fg_med_term
+			//
+			this.c1fg_med_term.Location = new System.Drawing.Point(12, 2176);
+			this.c1fg_med_term.Name = "c1fg_med_term";
+			this.c1fg_med_term.Size = new System.Drawing.Size(400, 200);
+			this.c1fg_med_term.TabIndex = 79;
+			//
+			// GroupBox1
+			//
+			this.GroupBox1.Location = new System.Drawing.Point(418, 2176);
+			this.GroupBox1.Name = "GroupBox1";
+			this.GroupBox1.Size = new System.Drawing.Size(200, 120);
+			this.GroupBox1.TabStop = false;
+			//
+			// rbtn_med_record
+			//
+			this.rbtn_med_record.Location = new System.Drawing.Point(624, 2176);
+			this.rbtn_med_record.Name = "rbtn_med_record";
+			this.rbtn_med_record.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_med_record.TabIndex = 81;
+			this.rbtn_med_record.UseVisualStyleBackColor = true;
+			//
+			// rbtn_diagnosis
+			//
+			this.rbtn_diagnosis.Location = new System.Drawing.Point(12, 2382);
+			this.rbtn_diagnosis.Name = "rbtn_diagnosis";
+			this.rbtn_diagnosis.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_diagnosis.TabIndex = 82;
+			this.rbtn_diagnosis.UseVisualStyleBackColor = true;
+			//
+			// rbtn_symptom
+			//
+			this.rbtn_symptom.Location = new System.Drawing.Point(138, 2382);
+			this.rbtn_symptom.Name = "rbtn_symptom";
+			this.rbtn_symptom.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_symptom.TabIndex = 83;
+			this.rbtn_symptom.UseVisualStyleBackColor = true;
+			//
+			// rbtn_chf_comp
+			//
+			this.rbtn_chf_comp.Location = new System.Drawing.Point(264, 2382);
+			this.rbtn_chf_comp.Name = "rbtn_chf_comp";
+			this.rbtn_chf_comp.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_chf_comp.TabIndex = 84;
+			this.rbtn_chf_comp.UseVisualStyleBackColor = true;
+			//
+			// cbbx_med_term_category
+			//
+			this.cbbx_med_term_category.Location = new System.Drawing.Point(390, 2382);
+			this.cbbx_med_term_category.Name = "cbbx_med_term_category";
+			this.cbbx_med_term_category.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_med_term_category.TabIndex = 85;
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(556, 2382);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// Button3
+			//
+			this.Button3.Location = new System.Drawing.Point(662, 2382);
+			this.Button3.Name = "Button3";
+			this.Button3.Size = new System.Drawing.Size(88, 28);
+			this.Button3.TabIndex = 87;
+			this.Button3.UseVisualStyleBackColor = true;
+			//
+			// gbx_DEBUG_99
+			//
+			this.gbx_DEBUG_99.Location = new System.Drawing.Point(12, 2416);
+			this.gbx_DEBUG_99.Name = "gbx_DEBUG_99";
+			this.gbx_DEBUG_99.Size = new System.Drawing.Size(200, 120);
+			this.gbx_DEBUG_99.TabStop = false;
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(218, 2416);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// Button4
+			//
+			this.Button4.Location = new System.Drawing.Point(324, 2416);
+			this.Button4.Name = "Button4";
+			this.Button4.Size = new System.Drawing.Size(88, 28);
+			this.Button4.TabIndex = 90;
+			this.Button4.UseVisualStyleBackColor = true;
+			//
+			// gbx_p1_user_img_add
+			//
+			this.gbx_p1_user_img_add.Location = new System.Drawing.Point(418, 2416);
+			this.gbx_p1_user_img_add.Name = "gbx_p1_user_img_add";
+			this.gbx_p1_user_img_add.Size = new System.Drawing.Size(200, 120);
+			this.gbx_p1_user_img_add.TabStop = false;
+			//
+			// Label6
+			//
+			this.Label6.Location = new System.Drawing.Point(624, 2416);
+			this.Label6.Name = "Label6";
+			this.Label6.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label7
+			//
+			this.Label7.Location = new System.Drawing.Point(12, 2542);
+			this.Label7.Name = "Label7";
+			this.Label7.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_p1_user_img_count
+			//
+			this.lbl_p1_user_img_count.Location = new System.Drawing.Point(118, 2542);
+			this.lbl_p1_user_img_count.Name = "lbl_p1_user_img_count";
+			this.lbl_p1_user_img_count.Size = new System.Drawing.Size(100, 20);
+			//
+			// CurrentThumbControl
+			//
+			this.CurrentThumbControl.Location = new System.Drawing.Point(224, 2542);
+			this.CurrentThumbControl.Name = "CurrentThumbControl";
+			this.CurrentThumbControl.Size = new System.Drawing.Size(88, 28);
+			this.CurrentThumbControl.TabIndex = 95;
+			this.CurrentThumbControl.UseVisualStyleBackColor = true;
+			//
+			// __pnl_textedit
+			//
+			this.__pnl_textedit.Location = new System.Drawing.Point(318, 2542);
+			this.__pnl_textedit.Name = "__pnl_textedit";
+			this.__pnl_textedit.Size = new System.Drawing.Size(200, 120);
+			//
+			// __pbx_annotation_color
+			//
+			this.__pbx_annotation_color.Location = new System.Drawing.Point(524, 2542);
+			this.__pbx_annotation_color.Name = "__pbx_annotation_color";
+			this.__pbx_annotation_color.Size = new System.Drawing.Size(100, 100);
+			this.__pbx_annotation_color.TabStop = false;
+			this.TabControl1.Controls.Add(this.TabPage1);
+			this.TabControl1.Controls.Add(this.TabPage2);
+			//
+			// DialogEkarteSchemaAddEdit
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 2674);
+			this.Controls.Add(this.__pbx_annotation_color);
+			this.Controls.Add(this.__pnl_textedit);
+			this.Controls.Add(this.CurrentThumbControl);
+			this.Controls.Add(this.lbl_p1_user_img_count);
+			this.Controls.Add(this.Label7);
+			this.Controls.Add(this.Label6);
+			this.Controls.Add(this.gbx_p1_user_img_add);
+			this.Controls.Add(this.Button4);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.gbx_DEBUG_99);
+			this.Controls.Add(this.Button3);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.cbbx_med_term_category);
+			this.Controls.Add(this.rbtn_chf_comp);
+			this.Controls.Add(this.rbtn_symptom);
+			this.Controls.Add(this.rbtn_diagnosis);
+			this.Controls.Add(this.rbtn_med_record);
+			this.Controls.Add(this.GroupBox1);
+			this.Controls.Add(this.c1fg_med_term);
+			this.Controls.Add(this.pnl_med_term);
+			this.Controls.Add(this.lbl_p1_msg_none_user);
+			this.Controls.Add(this.Button1);
+			this.Controls.Add(this.VScrollBar1);
+			this.Controls.Add(this.ImageKit1);
+			this.Controls.Add(this.Button2);
+			this.Controls.Add(this.gbx_DEBUG);
+			this.Controls.Add(this.btn_p2_edit);
+			this.Controls.Add(this.btn_dummy);
+			this.Controls.Add(this.Button11);
+			this.Controls.Add(this.btn_p2_add);
+			this.Controls.Add(this.btn_p2_cancel);
+			this.Controls.Add(this.Panel5);
+			this.Controls.Add(this.rbtn_anno_on);
+			this.Controls.Add(this.rbtn_anno_off);
+			this.Controls.Add(this.pnl_anntatoin_switch);
+			this.Controls.Add(this.pbx_palette_red);
+			this.Controls.Add(this.pbx_palette_blue);
+			this.Controls.Add(this.pbx_palette_black);
+			this.Controls.Add(this.pbx_palette_yellow);
+			this.Controls.Add(this.pbx_palette_green);
+			this.Controls.Add(this.pbx_palette_white);
+			this.Controls.Add(this.Label20);
+			this.Controls.Add(this.pbx_linecolor);
+			this.Controls.Add(this.Label11);
+			this.Controls.Add(this.pnl_linecolor);
+			this.Controls.Add(this.Panel15);
+			this.Controls.Add(this.Label19);
+			this.Controls.Add(this.pnl_linewidth20);
+			this.Controls.Add(this.Label17);
+			this.Controls.Add(this.pnl_linewidth7);
+			this.Controls.Add(this.Label16);
+			this.Controls.Add(this.pnl_linewidth3);
+			this.Controls.Add(this.Label18);
+			this.Controls.Add(this.pnl_linewidth12);
+			this.Controls.Add(this.pnl_linewidth);
+			this.Controls.Add(this.pbx_acute);
+			this.Controls.Add(this.pbx_normal);
+			this.Controls.Add(this.pbx_obtuse);
+			this.Controls.Add(this.pnl_arrowangle);
+			this.Controls.Add(this.pnl_linemenu);
+			this.Controls.Add(this.cbbx_fontsize);
+			this.Controls.Add(this.cbbx_fontname);
+			this.Controls.Add(this.rbtn_fontsize_s);
+			this.Controls.Add(this.rbtn_fontsize_m);
+			this.Controls.Add(this.rbtn_fontsize_l);
+			this.Controls.Add(this.Panel3);
+			this.Controls.Add(this.nud_fontsize);
+			this.Controls.Add(this.btn_textedit);
+			this.Controls.Add(this.pnl_textmenu);
+			this.Controls.Add(this.btn_undo_annotation);
+			this.Controls.Add(this.btn_anno_rect);
+			this.Controls.Add(this.btn_anno_line);
+			this.Controls.Add(this.btn_anno_select);
+			this.Controls.Add(this.btn_anno_free);
+			this.Controls.Add(this.btn_anno_arrow);
+			this.Controls.Add(this.btn_anno_ellipse);
+			this.Controls.Add(this.btn_anno_text);
+			this.Controls.Add(this.pnl_annotatoin_buttons);
+			this.Controls.Add(this.pnl_annotation);
+			this.Controls.Add(this.Panel4);
+			this.Controls.Add(this.TabControl1);
+			this.Controls.Add(this.Label4);
+			this.Controls.Add(this.Panel1);
+			this.Controls.Add(this.btn_p1_category_user);
+			this.Controls.Add(this.btn_p1_category_other);
+			this.Controls.Add(this.btn_p1_category_eyetooth);
+			this.Controls.Add(this.btn_p1_category_cat);
+			this.Controls.Add(this.btn_p1_category_dog);
+			this.Controls.Add(this.btn_p1_category_all);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.pnl_p1_thumbnail);
+			this.Controls.Add(this.lbl_p1_thumbnail_title);
+			this.Controls.Add(this.btn_p1_user_img_add);
+			this.Controls.Add(this.btn_p1_next);
+			this.Controls.Add(this.btn_p1_cancel);
+			this.Controls.Add(this.Panel2);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogEkarteSchemaAddEdit";
+			this.Panel2.ResumeLayout(false);
+			this.pnl_p1_thumbnail.ResumeLayout(false);
+			this.Panel1.ResumeLayout(false);
+			this.TabControl1.ResumeLayout(false);
+			this.TabPage1.ResumeLayout(false);
+			this.TabPage2.ResumeLayout(false);
+			this.Panel4.ResumeLayout(false);
+			this.pnl_annotation.ResumeLayout(false);
+			this.pnl_annotatoin_buttons.ResumeLayout(false);
+			this.pnl_textmenu.ResumeLayout(false);
+			this.Panel3.ResumeLayout(false);
+			this.pnl_linemenu.ResumeLayout(false);
+			this.pnl_arrowangle.ResumeLayout(false);
+			this.pnl_linewidth.ResumeLayout(false);
+			this.pnl_linewidth12.ResumeLayout(false);
+			this.pnl_linewidth3.ResumeLayout(false);
+			this.pnl_linewidth7.ResumeLayout(false);
+			this.pnl_linewidth20.ResumeLayout(false);
+			this.Panel15.ResumeLayout(false);
+			this.pnl_linecolor.ResumeLayout(false);
+			this.pnl_anntatoin_switch.ResumeLayout(false);
+			this.Panel5.ResumeLayout(false);
+			this.gbx_DEBUG.ResumeLayout(false);
+			this.pnl_med_term.ResumeLayout(false);
+			this.GroupBox1.ResumeLayout(false);
+			this.gbx_DEBUG_99.ResumeLayout(false);
+			this.gbx_p1_user_img_add.ResumeLayout(false);
+			this.__pnl_textedit.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

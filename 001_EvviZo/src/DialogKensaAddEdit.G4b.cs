@@ -1,0 +1,514 @@
+using System;
+using System.Windows.Forms;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Runtime.CompilerServices;
+using C1.Win.C1FlexGrid;
+using C1.Win.C1Input;
+
+namespace EvviZo
+{
+	public partial class DialogKensaAddEdit
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.Label4 = new System.Windows.Forms.Label();
+			this.Label9 = new System.Windows.Forms.Label();
+			this.btn_add = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
+			this.lbl_kensa_date = new System.Windows.Forms.Label();
+			this.Label2 = new System.Windows.Forms.Label();
+			this.Label3 = new System.Windows.Forms.Label();
+			this.lbl_kensa_age = new System.Windows.Forms.Label();
+			this.Label1 = new System.Windows.Forms.Label();
+			this.lbl_eval_title = new System.Windows.Forms.Label();
+			this.tbx_eval = new System.Windows.Forms.TextBox();
+			this.lbl_finding_title = new System.Windows.Forms.Label();
+			this.tbx_kensa_findings = new System.Windows.Forms.TextBox();
+			this.tbx_comment = new System.Windows.Forms.TextBox();
+			this.Label8 = new System.Windows.Forms.Label();
+			this.Label10 = new System.Windows.Forms.Label();
+			this.tbx_kensa_sp1 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp2 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp3 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp4 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp5 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp6 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp7 = new System.Windows.Forms.TextBox();
+			this.tbx_kensa_sp8 = new System.Windows.Forms.TextBox();
+			this.cbbx_format = new System.Windows.Forms.ComboBox();
+			this.Label11 = new System.Windows.Forms.Label();
+			this.C1FlexGrid_kn_input = new C1.Win.C1FlexGrid.C1FlexGrid();
+			this.C1TextBox_kensa_time = new C1.Win.C1Input.C1TextBox();
+			this.cbbx_eval = new System.Windows.Forms.ComboBox();
+			this.gbx_typical = new System.Windows.Forms.GroupBox();
+			this.cbbx_typical_category = new System.Windows.Forms.ComboBox();
+			this.rbtn_user = new System.Windows.Forms.RadioButton();
+			this.rbtn_cat = new System.Windows.Forms.RadioButton();
+			this.rbtn_dog = new System.Windows.Forms.RadioButton();
+			this.btn_edit = new System.Windows.Forms.Button();
+			this.pnl_finding = new System.Windows.Forms.Panel();
+			this.cbx_finding14 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding7 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding13 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding6 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding12 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding5 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding11 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding4 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding10 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding3 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding9 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding2 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding8 = new System.Windows.Forms.CheckBox();
+			this.cbx_finding1 = new System.Windows.Forms.CheckBox();
+			this.Panel1 = new System.Windows.Forms.Panel();
+			this.cbbx_eval_disp = new System.Windows.Forms.ComboBox();
+			this.gbx_typical.SuspendLayout();
+			this.pnl_finding.SuspendLayout();
+			this.Panel1.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(12, 12);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label9
+			//
+			this.Label9.Location = new System.Drawing.Point(118, 12);
+			this.Label9.Name = "Label9";
+			this.Label9.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_add
+			//
+			this.btn_add.Location = new System.Drawing.Point(224, 12);
+			this.btn_add.Name = "btn_add";
+			this.btn_add.Size = new System.Drawing.Size(88, 28);
+			this.btn_add.TabIndex = 2;
+			this.btn_add.Text = "追加";
+			this.btn_add.UseVisualStyleBackColor = true;
+			//
+			// btn_cancel
+			//
+			this.btn_cancel.Location = new System.Drawing.Point(318, 12);
+			this.btn_cancel.Name = "btn_cancel";
+			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_cancel.TabIndex = 3;
+			this.btn_cancel.Text = "キャンセル";
+			this.btn_cancel.UseVisualStyleBackColor = true;
+			//
+			// lbl_kensa_date
+			//
+			this.lbl_kensa_date.Location = new System.Drawing.Point(412, 12);
+			this.lbl_kensa_date.Name = "lbl_kensa_date";
+			this.lbl_kensa_date.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(518, 12);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(624, 12);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_kensa_age
+			//
+			this.lbl_kensa_age.Location = new System.Drawing.Point(12, 46);
+			this.lbl_kensa_age.Name = "lbl_kensa_age";
+			this.lbl_kensa_age.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(118, 46);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_eval_title
+			//
+			this.lbl_eval_title.Location = new System.Drawing.Point(224, 46);
+			this.lbl_eval_title.Name = "lbl_eval_title";
+			this.lbl_eval_title.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_eval
+			//
+			this.tbx_eval.Location = new System.Drawing.Point(330, 46);
+			this.tbx_eval.Name = "tbx_eval";
+			this.tbx_eval.Size = new System.Drawing.Size(160, 23);
+			this.tbx_eval.TabIndex = 10;
+			//
+			// lbl_finding_title
+			//
+			this.lbl_finding_title.Location = new System.Drawing.Point(496, 46);
+			this.lbl_finding_title.Name = "lbl_finding_title";
+			this.lbl_finding_title.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_kensa_findings
+			//
+			this.tbx_kensa_findings.Location = new System.Drawing.Point(602, 46);
+			this.tbx_kensa_findings.Name = "tbx_kensa_findings";
+			this.tbx_kensa_findings.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_findings.TabIndex = 12;
+			//
+			// tbx_comment
+			//
+			this.tbx_comment.Location = new System.Drawing.Point(12, 75);
+			this.tbx_comment.Name = "tbx_comment";
+			this.tbx_comment.Size = new System.Drawing.Size(160, 23);
+			this.tbx_comment.TabIndex = 13;
+			//
+			// Label8
+			//
+			this.Label8.Location = new System.Drawing.Point(178, 75);
+			this.Label8.Name = "Label8";
+			this.Label8.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label10
+			//
+			this.Label10.Location = new System.Drawing.Point(284, 75);
+			this.Label10.Name = "Label10";
+			this.Label10.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_kensa_sp1
+			//
+			this.tbx_kensa_sp1.Location = new System.Drawing.Point(390, 75);
+			this.tbx_kensa_sp1.Name = "tbx_kensa_sp1";
+			this.tbx_kensa_sp1.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp1.TabIndex = 16;
+			//
+			// tbx_kensa_sp2
+			//
+			this.tbx_kensa_sp2.Location = new System.Drawing.Point(556, 75);
+			this.tbx_kensa_sp2.Name = "tbx_kensa_sp2";
+			this.tbx_kensa_sp2.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp2.TabIndex = 17;
+			//
+			// tbx_kensa_sp3
+			//
+			this.tbx_kensa_sp3.Location = new System.Drawing.Point(12, 104);
+			this.tbx_kensa_sp3.Name = "tbx_kensa_sp3";
+			this.tbx_kensa_sp3.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp3.TabIndex = 18;
+			//
+			// tbx_kensa_sp4
+			//
+			this.tbx_kensa_sp4.Location = new System.Drawing.Point(178, 104);
+			this.tbx_kensa_sp4.Name = "tbx_kensa_sp4";
+			this.tbx_kensa_sp4.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp4.TabIndex = 19;
+			//
+			// tbx_kensa_sp5
+			//
+			this.tbx_kensa_sp5.Location = new System.Drawing.Point(344, 104);
+			this.tbx_kensa_sp5.Name = "tbx_kensa_sp5";
+			this.tbx_kensa_sp5.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp5.TabIndex = 20;
+			//
+			// tbx_kensa_sp6
+			//
+			this.tbx_kensa_sp6.Location = new System.Drawing.Point(510, 104);
+			this.tbx_kensa_sp6.Name = "tbx_kensa_sp6";
+			this.tbx_kensa_sp6.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp6.TabIndex = 21;
+			//
+			// tbx_kensa_sp7
+			//
+			this.tbx_kensa_sp7.Location = new System.Drawing.Point(12, 133);
+			this.tbx_kensa_sp7.Name = "tbx_kensa_sp7";
+			this.tbx_kensa_sp7.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp7.TabIndex = 22;
+			//
+			// tbx_kensa_sp8
+			//
+			this.tbx_kensa_sp8.Location = new System.Drawing.Point(178, 133);
+			this.tbx_kensa_sp8.Name = "tbx_kensa_sp8";
+			this.tbx_kensa_sp8.Size = new System.Drawing.Size(160, 23);
+			this.tbx_kensa_sp8.TabIndex = 23;
+			//
+			// cbbx_format
+			//
+			this.cbbx_format.Location = new System.Drawing.Point(344, 133);
+			this.cbbx_format.Name = "cbbx_format";
+			this.cbbx_format.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_format.TabIndex = 24;
+			//
+			// Label11
+			//
+			this.Label11.Location = new System.Drawing.Point(510, 133);
+			this.Label11.Name = "Label11";
+			this.Label11.Size = new System.Drawing.Size(100, 20);
+			//
+			// C1FlexGrid_kn_input
+			//
+			this.C1FlexGrid_kn_input.Location = new System.Drawing.Point(12, 162);
+			this.C1FlexGrid_kn_input.Name = "C1FlexGrid_kn_input";
+			this.C1FlexGrid_kn_input.Size = new System.Drawing.Size(400, 200);
+			this.C1FlexGrid_kn_input.TabIndex = 26;
+			//
+			// C1TextBox_kensa_time
+			//
+			this.C1TextBox_kensa_time.Location = new System.Drawing.Point(418, 162);
+			this.C1TextBox_kensa_time.Name = "C1TextBox_kensa_time";
+			this.C1TextBox_kensa_time.Size = new System.Drawing.Size(160, 23);
+			this.C1TextBox_kensa_time.TabIndex = 27;
+			//
+			// cbbx_eval
+			//
+			this.cbbx_eval.Location = new System.Drawing.Point(584, 162);
+			this.cbbx_eval.Name = "cbbx_eval";
+			this.cbbx_eval.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_eval.TabIndex = 28;
+			//
+			// gbx_typical
+			//
+			this.gbx_typical.Location = new System.Drawing.Point(12, 368);
+			this.gbx_typical.Name = "gbx_typical";
+			this.gbx_typical.Size = new System.Drawing.Size(200, 120);
+			this.gbx_typical.TabStop = false;
+			//
+			// cbbx_typical_category
+			//
+			this.cbbx_typical_category.Location = new System.Drawing.Point(218, 368);
+			this.cbbx_typical_category.Name = "cbbx_typical_category";
+			this.cbbx_typical_category.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_typical_category.TabIndex = 30;
+			//
+			// rbtn_user
+			//
+			this.rbtn_user.Location = new System.Drawing.Point(384, 368);
+			this.rbtn_user.Name = "rbtn_user";
+			this.rbtn_user.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_user.TabIndex = 31;
+			this.rbtn_user.UseVisualStyleBackColor = true;
+			//
+			// rbtn_cat
+			//
+			this.rbtn_cat.Location = new System.Drawing.Point(510, 368);
+			this.rbtn_cat.Name = "rbtn_cat";
+			this.rbtn_cat.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_cat.TabIndex = 32;
+			this.rbtn_cat.UseVisualStyleBackColor = true;
+			//
+			// rbtn_dog
+			//
+			this.rbtn_dog.Location = new System.Drawing.Point(636, 368);
+			this.rbtn_dog.Name = "rbtn_dog";
+			this.rbtn_dog.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_dog.TabIndex = 33;
+			this.rbtn_dog.UseVisualStyleBackColor = true;
+			//
+			// btn_edit
+			//
+			this.btn_edit.Location = new System.Drawing.Point(12, 494);
+			this.btn_edit.Name = "btn_edit";
+			this.btn_edit.Size = new System.Drawing.Size(88, 28);
+			this.btn_edit.TabIndex = 34;
+			this.btn_edit.Text = "編集";
+			this.btn_edit.UseVisualStyleBackColor = true;
+			//
+			// pnl_finding
+			//
+			this.pnl_finding.Location = new System.Drawing.Point(106, 494);
+			this.pnl_finding.Name = "pnl_finding";
+			this.pnl_finding.Size = new System.Drawing.Size(200, 120);
+			//
+			// cbx_finding14
+			//
+			this.cbx_finding14.Location = new System.Drawing.Point(312, 494);
+			this.cbx_finding14.Name = "cbx_finding14";
+			this.cbx_finding14.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding14.TabIndex = 36;
+			this.cbx_finding14.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding7
+			//
+			this.cbx_finding7.Location = new System.Drawing.Point(438, 494);
+			this.cbx_finding7.Name = "cbx_finding7";
+			this.cbx_finding7.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding7.TabIndex = 37;
+			this.cbx_finding7.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding13
+			//
+			this.cbx_finding13.Location = new System.Drawing.Point(564, 494);
+			this.cbx_finding13.Name = "cbx_finding13";
+			this.cbx_finding13.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding13.TabIndex = 38;
+			this.cbx_finding13.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding6
+			//
+			this.cbx_finding6.Location = new System.Drawing.Point(12, 620);
+			this.cbx_finding6.Name = "cbx_finding6";
+			this.cbx_finding6.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding6.TabIndex = 39;
+			this.cbx_finding6.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding12
+			//
+			this.cbx_finding12.Location = new System.Drawing.Point(138, 620);
+			this.cbx_finding12.Name = "cbx_finding12";
+			this.cbx_finding12.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding12.TabIndex = 40;
+			this.cbx_finding12.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding5
+			//
+			this.cbx_finding5.Location = new System.Drawing.Point(264, 620);
+			this.cbx_finding5.Name = "cbx_finding5";
+			this.cbx_finding5.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding5.TabIndex = 41;
+			this.cbx_finding5.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding11
+			//
+			this.cbx_finding11.Location = new System.Drawing.Point(390, 620);
+			this.cbx_finding11.Name = "cbx_finding11";
+			this.cbx_finding11.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding11.TabIndex = 42;
+			this.cbx_finding11.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding4
+			//
+			this.cbx_finding4.Location = new System.Drawing.Point(516, 620);
+			this.cbx_finding4.Name = "cbx_finding4";
+			this.cbx_finding4.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding4.TabIndex = 43;
+			this.cbx_finding4.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding10
+			//
+			this.cbx_finding10.Location = new System.Drawing.Point(642, 620);
+			this.cbx_finding10.Name = "cbx_finding10";
+			this.cbx_finding10.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding10.TabIndex = 44;
+			this.cbx_finding10.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding3
+			//
+			this.cbx_finding3.Location = new System.Drawing.Point(12, 646);
+			this.cbx_finding3.Name = "cbx_finding3";
+			this.cbx_finding3.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding3.TabIndex = 45;
+			this.cbx_finding3.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding9
+			//
+			this.cbx_finding9.Location = new System.Drawing.Point(138, 646);
+			this.cbx_finding9.Name = "cbx_finding9";
+			this.cbx_finding9.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding9.TabIndex = 46;
+			this.cbx_finding9.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding2
+			//
+			this.cbx_finding2.Location = new System.Drawing.Point(264, 646);
+			this.cbx_finding2.Name = "cbx_finding2";
+			this.cbx_finding2.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding2.TabIndex = 47;
+			this.cbx_finding2.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding8
+			//
+			this.cbx_finding8.Location = new System.Drawing.Point(390, 646);
+			this.cbx_finding8.Name = "cbx_finding8";
+			this.cbx_finding8.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding8.TabIndex = 48;
+			this.cbx_finding8.UseVisualStyleBackColor = true;
+			//
+			// cbx_finding1
+			//
+			this.cbx_finding1.Location = new System.Drawing.Point(516, 646);
+			this.cbx_finding1.Name = "cbx_finding1";
+			this.cbx_finding1.Size = new System.Drawing.Size(120, 20);
+			this.cbx_finding1.TabIndex = 49;
+			this.cbx_finding1.UseVisualStyleBackColor = true;
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(12, 672);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// cbbx_eval_disp
+			//
+			this.cbbx_eval_disp.Location = new System.Drawing.Point(218, 672);
+			this.cbbx_eval_disp.Name = "cbbx_eval_disp";
+			this.cbbx_eval_disp.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_eval_disp.TabIndex = 51;
+			//
+			// DialogKensaAddEdit
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 804);
+			this.Controls.Add(this.cbbx_eval_disp);
+			this.Controls.Add(this.Panel1);
+			this.Controls.Add(this.cbx_finding1);
+			this.Controls.Add(this.cbx_finding8);
+			this.Controls.Add(this.cbx_finding2);
+			this.Controls.Add(this.cbx_finding9);
+			this.Controls.Add(this.cbx_finding3);
+			this.Controls.Add(this.cbx_finding10);
+			this.Controls.Add(this.cbx_finding4);
+			this.Controls.Add(this.cbx_finding11);
+			this.Controls.Add(this.cbx_finding5);
+			this.Controls.Add(this.cbx_finding12);
+			this.Controls.Add(this.cbx_finding6);
+			this.Controls.Add(this.cbx_finding13);
+			this.Controls.Add(this.cbx_finding7);
+			this.Controls.Add(this.cbx_finding14);
+			this.Controls.Add(this.pnl_finding);
+			this.Controls.Add(this.btn_edit);
+			this.Controls.Add(this.rbtn_dog);
+			this.Controls.Add(this.rbtn_cat);
+			this.Controls.Add(this.rbtn_user);
+			this.Controls.Add(this.cbbx_typical_category);
+			this.Controls.Add(this.gbx_typical);
+			this.Controls.Add(this.cbbx_eval);
+			this.Controls.Add(this.C1TextBox_kensa_time);
+			this.Controls.Add(this.C1FlexGrid_kn_input);
+			this.Controls.Add(this.Label11);
+			this.Controls.Add(this.cbbx_format);
+			this.Controls.Add(this.tbx_kensa_sp8);
+			this.Controls.Add(this.tbx_kensa_sp7);
+			this.Controls.Add(this.tbx_kensa_sp6);
+			this.Controls.Add(this.tbx_kensa_sp5);
+			this.Controls.Add(this.tbx_kensa_sp4);
+			this.Controls.Add(this.tbx_kensa_sp3);
+			this.Controls.Add(this.tbx_kensa_sp2);
+			this.Controls.Add(this.tbx_kensa_sp1);
+			this.Controls.Add(this.Label10);
+			this.Controls.Add(this.Label8);
+			this.Controls.Add(this.tbx_comment);
+			this.Controls.Add(this.tbx_kensa_findings);
+			this.Controls.Add(this.lbl_finding_title);
+			this.Controls.Add(this.tbx_eval);
+			this.Controls.Add(this.lbl_eval_title);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.lbl_kensa_age);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.lbl_kensa_date);
+			this.Controls.Add(this.btn_cancel);
+			this.Controls.Add(this.btn_add);
+			this.Controls.Add(this.Label9);
+			this.Controls.Add(this.Label4);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogKensaAddEdit";
+			this.gbx_typical.ResumeLayout(false);
+			this.pnl_finding.ResumeLayout(false);
+			this.Panel1.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

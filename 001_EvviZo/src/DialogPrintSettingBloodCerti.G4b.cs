@@ -1,0 +1,347 @@
+using C1.C1Report;
+using Microsoft.VisualBasic.CompilerServices;
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Data;
+using System.Data.SqlClient;
+using System.Diagnostics;
+using System.Drawing;
+using System.Drawing.Printing;
+using System.Linq;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class DialogPrintSettingBloodCerti
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.components = new System.ComponentModel.Container();
+			this.Panel2 = new Panel();
+			this.btn_cancel = new Button();
+			this.btn_print = new Button();
+			this.btn_preview = new Button();
+			this.gbx_msg = new GroupBox();
+			this.lbl_msg = new Label();
+			this.gbx_prt_setting = new GroupBox();
+			this.lbl_land = new Label();
+			this.btn_prt_setting = new Button();
+			this.lbl_paper_name = new Label();
+			this.lbl_prt_name = new Label();
+			this.Label13 = new Label();
+			this.Label14 = new Label();
+			this.Label15 = new Label();
+			this.lbl_msg_prtset_load = new Label();
+			this.gbx_typical = new GroupBox();
+			this.rbtn_typical3 = new RadioButton();
+			this.rbtn_typical2 = new RadioButton();
+			this.rbtn_typical1 = new RadioButton();
+			this.pnl_blood_list_prtset = new Panel();
+			this.pnl_prt_setting = new Panel();
+			this.Label1 = new Label();
+			this.pnl_blood_graph_prtset = new Panel();
+			this.gbx_attending = new GroupBox();
+			this.cbx_job_title = new CheckBox();
+			this.rbtn_attending = new RadioButton();
+			this.rbtn_director = new RadioButton();
+			this.cbbx_attending = new ComboBox();
+			this.cbx_print_dupe = new CheckBox();
+			this.Timer1 = new Timer(this.components);
+			this.pnl_print_format = new Panel();
+			this.gbx_kn_format = new GroupBox();
+			this.cbbx_kensa_format = new ComboBox();
+			this.Panel2.SuspendLayout();
+			this.gbx_msg.SuspendLayout();
+			this.gbx_prt_setting.SuspendLayout();
+			this.gbx_typical.SuspendLayout();
+			this.pnl_blood_list_prtset.SuspendLayout();
+			this.pnl_prt_setting.SuspendLayout();
+			this.pnl_blood_graph_prtset.SuspendLayout();
+			this.gbx_attending.SuspendLayout();
+			this.pnl_print_format.SuspendLayout();
+			this.gbx_kn_format.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// Panel2
+			//
+			this.Panel2.Location = new System.Drawing.Point(12, 12);
+			this.Panel2.Name = "Panel2";
+			this.Panel2.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_cancel
+			//
+			this.btn_cancel.Location = new System.Drawing.Point(218, 12);
+			this.btn_cancel.Name = "btn_cancel";
+			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_cancel.TabIndex = 1;
+			this.btn_cancel.Text = "キャンセル";
+			this.btn_cancel.UseVisualStyleBackColor = true;
+			//
+			// btn_print
+			//
+			this.btn_print.Location = new System.Drawing.Point(312, 12);
+			this.btn_print.Name = "btn_print";
+			this.btn_print.Size = new System.Drawing.Size(88, 28);
+			this.btn_print.TabIndex = 2;
+			this.btn_print.Text = "印刷";
+			this.btn_print.UseVisualStyleBackColor = true;
+			//
+			// btn_preview
+			//
+			this.btn_preview.Location = new System.Drawing.Point(406, 12);
+			this.btn_preview.Name = "btn_preview";
+			this.btn_preview.Size = new System.Drawing.Size(88, 28);
+			this.btn_preview.TabIndex = 3;
+			this.btn_preview.Text = "プレビュー";
+			this.btn_preview.UseVisualStyleBackColor = true;
+			//
+			// gbx_msg
+			//
+			this.gbx_msg.Location = new System.Drawing.Point(500, 12);
+			this.gbx_msg.Name = "gbx_msg";
+			this.gbx_msg.Size = new System.Drawing.Size(200, 120);
+			this.gbx_msg.TabStop = false;
+			//
+			// lbl_msg
+			//
+			this.lbl_msg.Location = new System.Drawing.Point(12, 138);
+			this.lbl_msg.Name = "lbl_msg";
+			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
+			//
+			// gbx_prt_setting
+			//
+			this.gbx_prt_setting.Location = new System.Drawing.Point(118, 138);
+			this.gbx_prt_setting.Name = "gbx_prt_setting";
+			this.gbx_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.gbx_prt_setting.TabStop = false;
+			//
+			// lbl_land
+			//
+			this.lbl_land.Location = new System.Drawing.Point(324, 138);
+			this.lbl_land.Name = "lbl_land";
+			this.lbl_land.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_prt_setting
+			//
+			this.btn_prt_setting.Location = new System.Drawing.Point(430, 138);
+			this.btn_prt_setting.Name = "btn_prt_setting";
+			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
+			this.btn_prt_setting.TabIndex = 8;
+			this.btn_prt_setting.UseVisualStyleBackColor = true;
+			//
+			// lbl_paper_name
+			//
+			this.lbl_paper_name.Location = new System.Drawing.Point(524, 138);
+			this.lbl_paper_name.Name = "lbl_paper_name";
+			this.lbl_paper_name.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_prt_name
+			//
+			this.lbl_prt_name.Location = new System.Drawing.Point(630, 138);
+			this.lbl_prt_name.Name = "lbl_prt_name";
+			this.lbl_prt_name.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label13
+			//
+			this.Label13.Location = new System.Drawing.Point(12, 264);
+			this.Label13.Name = "Label13";
+			this.Label13.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label14
+			//
+			this.Label14.Location = new System.Drawing.Point(118, 264);
+			this.Label14.Name = "Label14";
+			this.Label14.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label15
+			//
+			this.Label15.Location = new System.Drawing.Point(224, 264);
+			this.Label15.Name = "Label15";
+			this.Label15.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_msg_prtset_load
+			//
+			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(330, 264);
+			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
+			this.lbl_msg_prtset_load.Size = new System.Drawing.Size(100, 20);
+			//
+			// gbx_typical
+			//
+			this.gbx_typical.Location = new System.Drawing.Point(436, 264);
+			this.gbx_typical.Name = "gbx_typical";
+			this.gbx_typical.Size = new System.Drawing.Size(200, 120);
+			this.gbx_typical.TabStop = false;
+			//
+			// rbtn_typical3
+			//
+			this.rbtn_typical3.Location = new System.Drawing.Point(642, 264);
+			this.rbtn_typical3.Name = "rbtn_typical3";
+			this.rbtn_typical3.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_typical3.TabIndex = 16;
+			this.rbtn_typical3.UseVisualStyleBackColor = true;
+			//
+			// rbtn_typical2
+			//
+			this.rbtn_typical2.Location = new System.Drawing.Point(12, 390);
+			this.rbtn_typical2.Name = "rbtn_typical2";
+			this.rbtn_typical2.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_typical2.TabIndex = 17;
+			this.rbtn_typical2.UseVisualStyleBackColor = true;
+			//
+			// rbtn_typical1
+			//
+			this.rbtn_typical1.Location = new System.Drawing.Point(138, 390);
+			this.rbtn_typical1.Name = "rbtn_typical1";
+			this.rbtn_typical1.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_typical1.TabIndex = 18;
+			this.rbtn_typical1.UseVisualStyleBackColor = true;
+			//
+			// pnl_blood_list_prtset
+			//
+			this.pnl_blood_list_prtset.Location = new System.Drawing.Point(264, 390);
+			this.pnl_blood_list_prtset.Name = "pnl_blood_list_prtset";
+			this.pnl_blood_list_prtset.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_prt_setting
+			//
+			this.pnl_prt_setting.Location = new System.Drawing.Point(470, 390);
+			this.pnl_prt_setting.Name = "pnl_prt_setting";
+			this.pnl_prt_setting.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(676, 390);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_blood_graph_prtset
+			//
+			this.pnl_blood_graph_prtset.Location = new System.Drawing.Point(12, 516);
+			this.pnl_blood_graph_prtset.Name = "pnl_blood_graph_prtset";
+			this.pnl_blood_graph_prtset.Size = new System.Drawing.Size(200, 120);
+			//
+			// gbx_attending
+			//
+			this.gbx_attending.Location = new System.Drawing.Point(218, 516);
+			this.gbx_attending.Name = "gbx_attending";
+			this.gbx_attending.Size = new System.Drawing.Size(200, 120);
+			this.gbx_attending.TabStop = false;
+			//
+			// cbx_job_title
+			//
+			this.cbx_job_title.Location = new System.Drawing.Point(424, 516);
+			this.cbx_job_title.Name = "cbx_job_title";
+			this.cbx_job_title.Size = new System.Drawing.Size(120, 20);
+			this.cbx_job_title.TabIndex = 24;
+			this.cbx_job_title.UseVisualStyleBackColor = true;
+			//
+			// rbtn_attending
+			//
+			this.rbtn_attending.Location = new System.Drawing.Point(550, 516);
+			this.rbtn_attending.Name = "rbtn_attending";
+			this.rbtn_attending.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_attending.TabIndex = 25;
+			this.rbtn_attending.UseVisualStyleBackColor = true;
+			//
+			// rbtn_director
+			//
+			this.rbtn_director.Location = new System.Drawing.Point(676, 516);
+			this.rbtn_director.Name = "rbtn_director";
+			this.rbtn_director.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_director.TabIndex = 26;
+			this.rbtn_director.UseVisualStyleBackColor = true;
+			//
+			// cbbx_attending
+			//
+			this.cbbx_attending.Location = new System.Drawing.Point(12, 642);
+			this.cbbx_attending.Name = "cbbx_attending";
+			this.cbbx_attending.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_attending.TabIndex = 27;
+			//
+			// cbx_print_dupe
+			//
+			this.cbx_print_dupe.Location = new System.Drawing.Point(178, 642);
+			this.cbx_print_dupe.Name = "cbx_print_dupe";
+			this.cbx_print_dupe.Size = new System.Drawing.Size(120, 20);
+			this.cbx_print_dupe.TabIndex = 28;
+			this.cbx_print_dupe.UseVisualStyleBackColor = true;
+			//
+			// pnl_print_format
+			//
+			this.pnl_print_format.Location = new System.Drawing.Point(304, 642);
+			this.pnl_print_format.Name = "pnl_print_format";
+			this.pnl_print_format.Size = new System.Drawing.Size(200, 120);
+			//
+			// gbx_kn_format
+			//
+			this.gbx_kn_format.Location = new System.Drawing.Point(510, 642);
+			this.gbx_kn_format.Name = "gbx_kn_format";
+			this.gbx_kn_format.Size = new System.Drawing.Size(200, 120);
+			this.gbx_kn_format.TabStop = false;
+			//
+			// cbbx_kensa_format
+			//
+			this.cbbx_kensa_format.Location = new System.Drawing.Point(12, 768);
+			this.cbbx_kensa_format.Name = "cbbx_kensa_format";
+			this.cbbx_kensa_format.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_kensa_format.TabIndex = 31;
+			//
+			// DialogPrintSettingBloodCerti
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 803);
+			this.Controls.Add(this.cbbx_kensa_format);
+			this.Controls.Add(this.gbx_kn_format);
+			this.Controls.Add(this.pnl_print_format);
+			this.Controls.Add(this.cbx_print_dupe);
+			this.Controls.Add(this.cbbx_attending);
+			this.Controls.Add(this.rbtn_director);
+			this.Controls.Add(this.rbtn_attending);
+			this.Controls.Add(this.cbx_job_title);
+			this.Controls.Add(this.gbx_attending);
+			this.Controls.Add(this.pnl_blood_graph_prtset);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.pnl_prt_setting);
+			this.Controls.Add(this.pnl_blood_list_prtset);
+			this.Controls.Add(this.rbtn_typical1);
+			this.Controls.Add(this.rbtn_typical2);
+			this.Controls.Add(this.rbtn_typical3);
+			this.Controls.Add(this.gbx_typical);
+			this.Controls.Add(this.lbl_msg_prtset_load);
+			this.Controls.Add(this.Label15);
+			this.Controls.Add(this.Label14);
+			this.Controls.Add(this.Label13);
+			this.Controls.Add(this.lbl_prt_name);
+			this.Controls.Add(this.lbl_paper_name);
+			this.Controls.Add(this.btn_prt_setting);
+			this.Controls.Add(this.lbl_land);
+			this.Controls.Add(this.gbx_prt_setting);
+			this.Controls.Add(this.lbl_msg);
+			this.Controls.Add(this.gbx_msg);
+			this.Controls.Add(this.btn_preview);
+			this.Controls.Add(this.btn_print);
+			this.Controls.Add(this.btn_cancel);
+			this.Controls.Add(this.Panel2);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogPrintSettingBloodCerti";
+			this.Panel2.ResumeLayout(false);
+			this.gbx_msg.ResumeLayout(false);
+			this.gbx_prt_setting.ResumeLayout(false);
+			this.gbx_typical.ResumeLayout(false);
+			this.pnl_blood_list_prtset.ResumeLayout(false);
+			this.pnl_prt_setting.ResumeLayout(false);
+			this.pnl_blood_graph_prtset.ResumeLayout(false);
+			this.gbx_attending.ResumeLayout(false);
+			this.pnl_print_format.ResumeLayout(false);
+			this.gbx_kn_format.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

@@ -1,0 +1,148 @@
+using System;
+using System.Windows.Forms;
+using Microsoft.VisualBasic.CompilerServices;
+using System.CodeDom.Compiler;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Diagnostics;
+using System.Runtime.CompilerServices;
+
+namespace EvviZo
+{
+	public partial class DialogUnRegistKarteAdd
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.Label1 = new System.Windows.Forms.Label();
+			this.btn_ok = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
+			this.Label2 = new System.Windows.Forms.Label();
+			this.Label3 = new System.Windows.Forms.Label();
+			this.Label4 = new System.Windows.Forms.Label();
+			this.tbx_pet_name = new System.Windows.Forms.TextBox();
+			this.cbbx_kind = new System.Windows.Forms.ComboBox();
+			this.Panel1 = new System.Windows.Forms.Panel();
+			this.lbl_warn_petnamesize = new System.Windows.Forms.Label();
+			this.lbl_warn_custnamesize = new System.Windows.Forms.Label();
+			this.tbx_custname_first = new System.Windows.Forms.TextBox();
+			this.tbx_custname_family = new System.Windows.Forms.TextBox();
+			this.Panel1.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(12, 12);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_ok
+			//
+			this.btn_ok.Location = new System.Drawing.Point(118, 12);
+			this.btn_ok.Name = "btn_ok";
+			this.btn_ok.Size = new System.Drawing.Size(88, 28);
+			this.btn_ok.TabIndex = 1;
+			this.btn_ok.Text = "OK";
+			this.btn_ok.UseVisualStyleBackColor = true;
+			//
+			// btn_cancel
+			//
+			this.btn_cancel.Location = new System.Drawing.Point(212, 12);
+			this.btn_cancel.Name = "btn_cancel";
+			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_cancel.TabIndex = 2;
+			this.btn_cancel.Text = "キャンセル";
+			this.btn_cancel.UseVisualStyleBackColor = true;
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(306, 12);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(412, 12);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(518, 12);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_pet_name
+			//
+			this.tbx_pet_name.Location = new System.Drawing.Point(624, 12);
+			this.tbx_pet_name.Name = "tbx_pet_name";
+			this.tbx_pet_name.Size = new System.Drawing.Size(160, 23);
+			this.tbx_pet_name.TabIndex = 6;
+			//
+			// cbbx_kind
+			//
+			this.cbbx_kind.Location = new System.Drawing.Point(12, 46);
+			this.cbbx_kind.Name = "cbbx_kind";
+			this.cbbx_kind.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_kind.TabIndex = 7;
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(178, 46);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_warn_petnamesize
+			//
+			this.lbl_warn_petnamesize.Location = new System.Drawing.Point(384, 46);
+			this.lbl_warn_petnamesize.Name = "lbl_warn_petnamesize";
+			this.lbl_warn_petnamesize.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_warn_custnamesize
+			//
+			this.lbl_warn_custnamesize.Location = new System.Drawing.Point(490, 46);
+			this.lbl_warn_custnamesize.Name = "lbl_warn_custnamesize";
+			this.lbl_warn_custnamesize.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_custname_first
+			//
+			this.tbx_custname_first.Location = new System.Drawing.Point(596, 46);
+			this.tbx_custname_first.Name = "tbx_custname_first";
+			this.tbx_custname_first.Size = new System.Drawing.Size(160, 23);
+			this.tbx_custname_first.TabIndex = 11;
+			//
+			// tbx_custname_family
+			//
+			this.tbx_custname_family.Location = new System.Drawing.Point(12, 172);
+			this.tbx_custname_family.Name = "tbx_custname_family";
+			this.tbx_custname_family.Size = new System.Drawing.Size(160, 23);
+			this.tbx_custname_family.TabIndex = 12;
+			//
+			// DialogUnRegistKarteAdd
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 207);
+			this.Controls.Add(this.tbx_custname_family);
+			this.Controls.Add(this.tbx_custname_first);
+			this.Controls.Add(this.lbl_warn_custnamesize);
+			this.Controls.Add(this.lbl_warn_petnamesize);
+			this.Controls.Add(this.Panel1);
+			this.Controls.Add(this.cbbx_kind);
+			this.Controls.Add(this.tbx_pet_name);
+			this.Controls.Add(this.Label4);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.btn_cancel);
+			this.Controls.Add(this.btn_ok);
+			this.Controls.Add(this.Label1);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogUnRegistKarteAdd";
+			this.Panel1.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

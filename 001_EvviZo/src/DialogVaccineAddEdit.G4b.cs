@@ -1,0 +1,927 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Diagnostics;
+using System.Drawing;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+using Calender;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	public partial class DialogVaccineAddEdit
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this._kSelLabel = new LabelEx();
+			this._kPeriodLabel = new LabelEx();
+			this.pkscal = new Peaks_Calendar7();
+			this.LabelEx1 = new LabelEx();
+			this.lbl_vacdate_last = new LabelEx();
+			this.Panel1 = new Panel();
+			this.LabelEx7 = new LabelEx();
+			this.lbl_vacname_secondlast = new LabelEx();
+			this.lbl_vacname_last = new LabelEx();
+			this.lbl_vacdate_secondlast = new LabelEx();
+			this.LabelEx3 = new LabelEx();
+			this.LabelEx2 = new LabelEx();
+			this.LabelEx8 = new LabelEx();
+			this.lbl_vacdate_next_secondlast = new LabelEx();
+			this.lbl_vacdate_next_last = new LabelEx();
+			this.Label3 = new System.Windows.Forms.Label();
+			this.Label1 = new System.Windows.Forms.Label();
+			this.Label2 = new System.Windows.Forms.Label();
+			this.cbbx_vactype = new System.Windows.Forms.ComboBox();
+			this.cbbx_vacname = new System.Windows.Forms.ComboBox();
+			this.Label5 = new System.Windows.Forms.Label();
+			this.Label6 = new System.Windows.Forms.Label();
+			this.Label7 = new System.Windows.Forms.Label();
+			this.Label8 = new System.Windows.Forms.Label();
+			this.tbx_lotno1 = new TextBox();
+			this.tbx_lotno2 = new TextBox();
+			this.tbx_no1 = new TextBox();
+			this.tbx_no2 = new TextBox();
+			this.btn_add = new Button();
+			this.btn_cancel = new Button();
+			this.tbx_vacdate_next = new TextBox();
+			this.lbl_vac_date = new System.Windows.Forms.Label();
+			this.Label4 = new System.Windows.Forms.Label();
+			this.btn_edit = new Button();
+			this.lbl_jump_3week = new LabelEx();
+			this.lbl_jump_1month = new LabelEx();
+			this.lbl_jump_3month = new LabelEx();
+			this.lbl_jump_6month = new LabelEx();
+			this.lbl_jump_1year = new LabelEx();
+			this.lbl_jump_3year = new LabelEx();
+			this.btn_set_consult_date = new Button();
+			this.lbl_consulte_date = new System.Windows.Forms.Label();
+			this.pnl_vac = new Panel();
+			this.pnl_btns = new Panel();
+			this.Label9 = new System.Windows.Forms.Label();
+			this.pnl_abt = new Panel();
+			this.lbl_jump_3year_vacchk = new LabelEx();
+			this.lbl_jump_1year_vacchk = new LabelEx();
+			this.lbl_jump_6month_vacchk = new LabelEx();
+			this.lbl_jump_3month_vacchk = new LabelEx();
+			this.lbl_jump_1month_vacchk = new LabelEx();
+			this.lbl_jump_3week_vacchk = new LabelEx();
+			this.tbx_vacchk_date_next = new TextBox();
+			this.pkscal_vacchk = new Peaks_Calendar7();
+			this.Label20 = new System.Windows.Forms.Label();
+			this.Label19 = new System.Windows.Forms.Label();
+			this.pnl_vacchk_result = new Panel();
+			this.cbbx_vacchk_score3 = new System.Windows.Forms.ComboBox();
+			this.cbbx_vacchk_score2 = new System.Windows.Forms.ComboBox();
+			this.cbbx_vacchk_score1 = new System.Windows.Forms.ComboBox();
+			this.Label22 = new System.Windows.Forms.Label();
+			this.Label23 = new System.Windows.Forms.Label();
+			this.Label21 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_result3 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_result2 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_result1 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_name1 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_name3 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_name2 = new System.Windows.Forms.Label();
+			this.Label12 = new System.Windows.Forms.Label();
+			this.Label11 = new System.Windows.Forms.Label();
+			this.lbl_vacchk_date = new System.Windows.Forms.Label();
+			this.Label10 = new System.Windows.Forms.Label();
+			this.C1DockingTab1 = new C1.Win.C1Command.C1DockingTab();
+			this.C1DockingTabPage1 = new C1.Win.C1Command.C1DockingTabPage();
+			this.C1DockingTabPage2 = new C1.Win.C1Command.C1DockingTabPage();
+			this.lbl_DEBUG = new System.Windows.Forms.Label();
+			this.Panel2 = new Panel();
+			this.rbtn_vacchk = new System.Windows.Forms.RadioButton();
+			this.rbtn_abt = new System.Windows.Forms.RadioButton();
+			this.pnl_abt_result = new Panel();
+			this.lbl_abt_name3 = new System.Windows.Forms.Label();
+			this.lbl_abt_name2 = new System.Windows.Forms.Label();
+			this.lbl_abt_name1 = new System.Windows.Forms.Label();
+			this.Label13 = new System.Windows.Forms.Label();
+			this.Label15 = new System.Windows.Forms.Label();
+			this.Label24 = new System.Windows.Forms.Label();
+			this.tbx_abt_result_val3 = new TextBox();
+			this.tbx_abt_result_val2 = new TextBox();
+			this.tbx_abt_result_val1 = new TextBox();
+			this.Label26 = new System.Windows.Forms.Label();
+			this.lbl_abt_result3 = new System.Windows.Forms.Label();
+			this.lbl_abt_result2 = new System.Windows.Forms.Label();
+			this.lbl_abt_result1 = new System.Windows.Forms.Label();
+			this.Label31 = new System.Windows.Forms.Label();
+			this.Label30 = new System.Windows.Forms.Label();
+			this.pnl_adt1 = new Panel();
+			this.pnl_adt2 = new Panel();
+			this.pnl_adt3 = new Panel();
+			this.pnl_vacchk1 = new Panel();
+			this.pnl_vacchk2 = new Panel();
+			this.pnl_vacchk3 = new Panel();
+			this.lbl_abt_info = new System.Windows.Forms.Label();
+			this.lbl_jump_2year = new LabelEx();
+			this.Panel1.SuspendLayout();
+			this.pnl_vac.SuspendLayout();
+			this.pnl_btns.SuspendLayout();
+			this.pnl_abt.SuspendLayout();
+			this.pnl_vacchk_result.SuspendLayout();
+			this.C1DockingTab1.SuspendLayout();
+			this.C1DockingTabPage1.SuspendLayout();
+			this.C1DockingTabPage2.SuspendLayout();
+			this.Panel2.SuspendLayout();
+			this.pnl_abt_result.SuspendLayout();
+			this.pnl_adt1.SuspendLayout();
+			this.pnl_adt2.SuspendLayout();
+			this.pnl_adt3.SuspendLayout();
+			this.pnl_vacchk1.SuspendLayout();
+			this.pnl_vacchk2.SuspendLayout();
+			this.pnl_vacchk3.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// _kSelLabel
+			//
+			this._kSelLabel.Location = new System.Drawing.Point(12, 12);
+			this._kSelLabel.Name = "_kSelLabel";
+			this._kSelLabel.Size = new System.Drawing.Size(100, 20);
+			//
+			// _kPeriodLabel
+			//
+			this._kPeriodLabel.Location = new System.Drawing.Point(118, 12);
+			this._kPeriodLabel.Name = "_kPeriodLabel";
+			this._kPeriodLabel.Size = new System.Drawing.Size(100, 20);
+			//
+			// pkscal
+			//
+			this.pkscal.Location = new System.Drawing.Point(224, 12);
+			this.pkscal.Name = "pkscal";
+			this.pkscal.Size = new System.Drawing.Size(230, 180);
+			this.pkscal.TabIndex = 2;
+			//
+			// LabelEx1
+			//
+			this.LabelEx1.Location = new System.Drawing.Point(460, 12);
+			this.LabelEx1.Name = "LabelEx1";
+			this.LabelEx1.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacdate_last
+			//
+			this.lbl_vacdate_last.Location = new System.Drawing.Point(566, 12);
+			this.lbl_vacdate_last.Name = "lbl_vacdate_last";
+			this.lbl_vacdate_last.Size = new System.Drawing.Size(100, 20);
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(12, 198);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// LabelEx7
+			//
+			this.LabelEx7.Location = new System.Drawing.Point(218, 198);
+			this.LabelEx7.Name = "LabelEx7";
+			this.LabelEx7.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacname_secondlast
+			//
+			this.lbl_vacname_secondlast.Location = new System.Drawing.Point(324, 198);
+			this.lbl_vacname_secondlast.Name = "lbl_vacname_secondlast";
+			this.lbl_vacname_secondlast.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacname_last
+			//
+			this.lbl_vacname_last.Location = new System.Drawing.Point(430, 198);
+			this.lbl_vacname_last.Name = "lbl_vacname_last";
+			this.lbl_vacname_last.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacdate_secondlast
+			//
+			this.lbl_vacdate_secondlast.Location = new System.Drawing.Point(536, 198);
+			this.lbl_vacdate_secondlast.Name = "lbl_vacdate_secondlast";
+			this.lbl_vacdate_secondlast.Size = new System.Drawing.Size(100, 20);
+			//
+			// LabelEx3
+			//
+			this.LabelEx3.Location = new System.Drawing.Point(642, 198);
+			this.LabelEx3.Name = "LabelEx3";
+			this.LabelEx3.Size = new System.Drawing.Size(100, 20);
+			//
+			// LabelEx2
+			//
+			this.LabelEx2.Location = new System.Drawing.Point(12, 324);
+			this.LabelEx2.Name = "LabelEx2";
+			this.LabelEx2.Size = new System.Drawing.Size(100, 20);
+			//
+			// LabelEx8
+			//
+			this.LabelEx8.Location = new System.Drawing.Point(118, 324);
+			this.LabelEx8.Name = "LabelEx8";
+			this.LabelEx8.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacdate_next_secondlast
+			//
+			this.lbl_vacdate_next_secondlast.Location = new System.Drawing.Point(224, 324);
+			this.lbl_vacdate_next_secondlast.Name = "lbl_vacdate_next_secondlast";
+			this.lbl_vacdate_next_secondlast.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacdate_next_last
+			//
+			this.lbl_vacdate_next_last.Location = new System.Drawing.Point(330, 324);
+			this.lbl_vacdate_next_last.Name = "lbl_vacdate_next_last";
+			this.lbl_vacdate_next_last.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(436, 324);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(542, 324);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(648, 324);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// cbbx_vactype
+			//
+			this.cbbx_vactype.Location = new System.Drawing.Point(12, 350);
+			this.cbbx_vactype.Name = "cbbx_vactype";
+			this.cbbx_vactype.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vactype.TabIndex = 18;
+			//
+			// cbbx_vacname
+			//
+			this.cbbx_vacname.Location = new System.Drawing.Point(178, 350);
+			this.cbbx_vacname.Name = "cbbx_vacname";
+			this.cbbx_vacname.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacname.TabIndex = 19;
+			//
+			// Label5
+			//
+			this.Label5.Location = new System.Drawing.Point(344, 350);
+			this.Label5.Name = "Label5";
+			this.Label5.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label6
+			//
+			this.Label6.Location = new System.Drawing.Point(450, 350);
+			this.Label6.Name = "Label6";
+			this.Label6.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label7
+			//
+			this.Label7.Location = new System.Drawing.Point(556, 350);
+			this.Label7.Name = "Label7";
+			this.Label7.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label8
+			//
+			this.Label8.Location = new System.Drawing.Point(662, 350);
+			this.Label8.Name = "Label8";
+			this.Label8.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_lotno1
+			//
+			this.tbx_lotno1.Location = new System.Drawing.Point(12, 379);
+			this.tbx_lotno1.Name = "tbx_lotno1";
+			this.tbx_lotno1.Size = new System.Drawing.Size(160, 23);
+			this.tbx_lotno1.TabIndex = 24;
+			//
+			// tbx_lotno2
+			//
+			this.tbx_lotno2.Location = new System.Drawing.Point(178, 379);
+			this.tbx_lotno2.Name = "tbx_lotno2";
+			this.tbx_lotno2.Size = new System.Drawing.Size(160, 23);
+			this.tbx_lotno2.TabIndex = 25;
+			//
+			// tbx_no1
+			//
+			this.tbx_no1.Location = new System.Drawing.Point(344, 379);
+			this.tbx_no1.Name = "tbx_no1";
+			this.tbx_no1.Size = new System.Drawing.Size(160, 23);
+			this.tbx_no1.TabIndex = 26;
+			//
+			// tbx_no2
+			//
+			this.tbx_no2.Location = new System.Drawing.Point(510, 379);
+			this.tbx_no2.Name = "tbx_no2";
+			this.tbx_no2.Size = new System.Drawing.Size(160, 23);
+			this.tbx_no2.TabIndex = 27;
+			//
+			// btn_add
+			//
+			this.btn_add.Location = new System.Drawing.Point(676, 379);
+			this.btn_add.Name = "btn_add";
+			this.btn_add.Size = new System.Drawing.Size(88, 28);
+			this.btn_add.TabIndex = 28;
+			this.btn_add.Text = "追加";
+			this.btn_add.UseVisualStyleBackColor = true;
+			//
+			// btn_cancel
+			//
+			this.btn_cancel.Location = new System.Drawing.Point(12, 413);
+			this.btn_cancel.Name = "btn_cancel";
+			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_cancel.TabIndex = 29;
+			this.btn_cancel.Text = "キャンセル";
+			this.btn_cancel.UseVisualStyleBackColor = true;
+			//
+			// tbx_vacdate_next
+			//
+			this.tbx_vacdate_next.Location = new System.Drawing.Point(106, 413);
+			this.tbx_vacdate_next.Name = "tbx_vacdate_next";
+			this.tbx_vacdate_next.Size = new System.Drawing.Size(160, 23);
+			this.tbx_vacdate_next.TabIndex = 30;
+			//
+			// lbl_vac_date
+			//
+			this.lbl_vac_date.Location = new System.Drawing.Point(272, 413);
+			this.lbl_vac_date.Name = "lbl_vac_date";
+			this.lbl_vac_date.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(378, 413);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_edit
+			//
+			this.btn_edit.Location = new System.Drawing.Point(484, 413);
+			this.btn_edit.Name = "btn_edit";
+			this.btn_edit.Size = new System.Drawing.Size(88, 28);
+			this.btn_edit.TabIndex = 33;
+			this.btn_edit.Text = "編集";
+			this.btn_edit.UseVisualStyleBackColor = true;
+			//
+			// lbl_jump_3week
+			//
+			this.lbl_jump_3week.Location = new System.Drawing.Point(578, 413);
+			this.lbl_jump_3week.Name = "lbl_jump_3week";
+			this.lbl_jump_3week.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_1month
+			//
+			this.lbl_jump_1month.Location = new System.Drawing.Point(684, 413);
+			this.lbl_jump_1month.Name = "lbl_jump_1month";
+			this.lbl_jump_1month.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_3month
+			//
+			this.lbl_jump_3month.Location = new System.Drawing.Point(12, 447);
+			this.lbl_jump_3month.Name = "lbl_jump_3month";
+			this.lbl_jump_3month.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_6month
+			//
+			this.lbl_jump_6month.Location = new System.Drawing.Point(118, 447);
+			this.lbl_jump_6month.Name = "lbl_jump_6month";
+			this.lbl_jump_6month.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_1year
+			//
+			this.lbl_jump_1year.Location = new System.Drawing.Point(224, 447);
+			this.lbl_jump_1year.Name = "lbl_jump_1year";
+			this.lbl_jump_1year.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_3year
+			//
+			this.lbl_jump_3year.Location = new System.Drawing.Point(330, 447);
+			this.lbl_jump_3year.Name = "lbl_jump_3year";
+			this.lbl_jump_3year.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_set_consult_date
+			//
+			this.btn_set_consult_date.Location = new System.Drawing.Point(436, 447);
+			this.btn_set_consult_date.Name = "btn_set_consult_date";
+			this.btn_set_consult_date.Size = new System.Drawing.Size(88, 28);
+			this.btn_set_consult_date.TabIndex = 40;
+			this.btn_set_consult_date.Text = "設定";
+			this.btn_set_consult_date.UseVisualStyleBackColor = true;
+			//
+			// lbl_consulte_date
+			//
+			this.lbl_consulte_date.Location = new System.Drawing.Point(530, 447);
+			this.lbl_consulte_date.Name = "lbl_consulte_date";
+			this.lbl_consulte_date.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_vac
+			//
+			this.pnl_vac.Location = new System.Drawing.Point(12, 481);
+			this.pnl_vac.Name = "pnl_vac";
+			this.pnl_vac.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_btns
+			//
+			this.pnl_btns.Location = new System.Drawing.Point(218, 481);
+			this.pnl_btns.Name = "pnl_btns";
+			this.pnl_btns.Size = new System.Drawing.Size(200, 120);
+			//
+			// Label9
+			//
+			this.Label9.Location = new System.Drawing.Point(424, 481);
+			this.Label9.Name = "Label9";
+			this.Label9.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_abt
+			//
+			this.pnl_abt.Location = new System.Drawing.Point(530, 481);
+			this.pnl_abt.Name = "pnl_abt";
+			this.pnl_abt.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_jump_3year_vacchk
+			//
+			this.lbl_jump_3year_vacchk.Location = new System.Drawing.Point(12, 607);
+			this.lbl_jump_3year_vacchk.Name = "lbl_jump_3year_vacchk";
+			this.lbl_jump_3year_vacchk.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_1year_vacchk
+			//
+			this.lbl_jump_1year_vacchk.Location = new System.Drawing.Point(118, 607);
+			this.lbl_jump_1year_vacchk.Name = "lbl_jump_1year_vacchk";
+			this.lbl_jump_1year_vacchk.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_6month_vacchk
+			//
+			this.lbl_jump_6month_vacchk.Location = new System.Drawing.Point(224, 607);
+			this.lbl_jump_6month_vacchk.Name = "lbl_jump_6month_vacchk";
+			this.lbl_jump_6month_vacchk.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_3month_vacchk
+			//
+			this.lbl_jump_3month_vacchk.Location = new System.Drawing.Point(330, 607);
+			this.lbl_jump_3month_vacchk.Name = "lbl_jump_3month_vacchk";
+			this.lbl_jump_3month_vacchk.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_1month_vacchk
+			//
+			this.lbl_jump_1month_vacchk.Location = new System.Drawing.Point(436, 607);
+			this.lbl_jump_1month_vacchk.Name = "lbl_jump_1month_vacchk";
+			this.lbl_jump_1month_vacchk.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_3week_vacchk
+			//
+			this.lbl_jump_3week_vacchk.Location = new System.Drawing.Point(542, 607);
+			this.lbl_jump_3week_vacchk.Name = "lbl_jump_3week_vacchk";
+			this.lbl_jump_3week_vacchk.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_vacchk_date_next
+			//
+			this.tbx_vacchk_date_next.Location = new System.Drawing.Point(12, 633);
+			this.tbx_vacchk_date_next.Name = "tbx_vacchk_date_next";
+			this.tbx_vacchk_date_next.Size = new System.Drawing.Size(160, 23);
+			this.tbx_vacchk_date_next.TabIndex = 52;
+			//
+			// pkscal_vacchk
+			//
+			this.pkscal_vacchk.Location = new System.Drawing.Point(178, 633);
+			this.pkscal_vacchk.Name = "pkscal_vacchk";
+			this.pkscal_vacchk.Size = new System.Drawing.Size(230, 180);
+			this.pkscal_vacchk.TabIndex = 53;
+			//
+			// Label20
+			//
+			this.Label20.Location = new System.Drawing.Point(414, 633);
+			this.Label20.Name = "Label20";
+			this.Label20.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label19
+			//
+			this.Label19.Location = new System.Drawing.Point(520, 633);
+			this.Label19.Name = "Label19";
+			this.Label19.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_vacchk_result
+			//
+			this.pnl_vacchk_result.Location = new System.Drawing.Point(12, 819);
+			this.pnl_vacchk_result.Name = "pnl_vacchk_result";
+			this.pnl_vacchk_result.Size = new System.Drawing.Size(200, 120);
+			//
+			// cbbx_vacchk_score3
+			//
+			this.cbbx_vacchk_score3.Location = new System.Drawing.Point(218, 819);
+			this.cbbx_vacchk_score3.Name = "cbbx_vacchk_score3";
+			this.cbbx_vacchk_score3.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacchk_score3.TabIndex = 57;
+			//
+			// cbbx_vacchk_score2
+			//
+			this.cbbx_vacchk_score2.Location = new System.Drawing.Point(384, 819);
+			this.cbbx_vacchk_score2.Name = "cbbx_vacchk_score2";
+			this.cbbx_vacchk_score2.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacchk_score2.TabIndex = 58;
+			//
+			// cbbx_vacchk_score1
+			//
+			this.cbbx_vacchk_score1.Location = new System.Drawing.Point(550, 819);
+			this.cbbx_vacchk_score1.Name = "cbbx_vacchk_score1";
+			this.cbbx_vacchk_score1.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacchk_score1.TabIndex = 59;
+			//
+			// Label22
+			//
+			this.Label22.Location = new System.Drawing.Point(12, 945);
+			this.Label22.Name = "Label22";
+			this.Label22.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label23
+			//
+			this.Label23.Location = new System.Drawing.Point(118, 945);
+			this.Label23.Name = "Label23";
+			this.Label23.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label21
+			//
+			this.Label21.Location = new System.Drawing.Point(224, 945);
+			this.Label21.Name = "Label21";
+			this.Label21.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_result3
+			//
+			this.lbl_vacchk_result3.Location = new System.Drawing.Point(330, 945);
+			this.lbl_vacchk_result3.Name = "lbl_vacchk_result3";
+			this.lbl_vacchk_result3.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_result2
+			//
+			this.lbl_vacchk_result2.Location = new System.Drawing.Point(436, 945);
+			this.lbl_vacchk_result2.Name = "lbl_vacchk_result2";
+			this.lbl_vacchk_result2.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_result1
+			//
+			this.lbl_vacchk_result1.Location = new System.Drawing.Point(542, 945);
+			this.lbl_vacchk_result1.Name = "lbl_vacchk_result1";
+			this.lbl_vacchk_result1.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_name1
+			//
+			this.lbl_vacchk_name1.Location = new System.Drawing.Point(648, 945);
+			this.lbl_vacchk_name1.Name = "lbl_vacchk_name1";
+			this.lbl_vacchk_name1.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_name3
+			//
+			this.lbl_vacchk_name3.Location = new System.Drawing.Point(12, 971);
+			this.lbl_vacchk_name3.Name = "lbl_vacchk_name3";
+			this.lbl_vacchk_name3.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_name2
+			//
+			this.lbl_vacchk_name2.Location = new System.Drawing.Point(118, 971);
+			this.lbl_vacchk_name2.Name = "lbl_vacchk_name2";
+			this.lbl_vacchk_name2.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label12
+			//
+			this.Label12.Location = new System.Drawing.Point(224, 971);
+			this.Label12.Name = "Label12";
+			this.Label12.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label11
+			//
+			this.Label11.Location = new System.Drawing.Point(330, 971);
+			this.Label11.Name = "Label11";
+			this.Label11.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_vacchk_date
+			//
+			this.lbl_vacchk_date.Location = new System.Drawing.Point(436, 971);
+			this.lbl_vacchk_date.Name = "lbl_vacchk_date";
+			this.lbl_vacchk_date.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label10
+			//
+			this.Label10.Location = new System.Drawing.Point(542, 971);
+			this.Label10.Name = "Label10";
+			this.Label10.Size = new System.Drawing.Size(100, 20);
+			//
+			// C1DockingTab1
+			//
+			this.C1DockingTab1.Location = new System.Drawing.Point(12, 997);
+			this.C1DockingTab1.Name = "C1DockingTab1";
+			this.C1DockingTab1.Size = new System.Drawing.Size(780, 300);
+			this.C1DockingTab1.TabIndex = 73;
+			//
+			// C1DockingTabPage1
+			//
+			this.C1DockingTabPage1.Name = "C1DockingTabPage1";
+			//
+			// C1DockingTabPage2
+			//
+			this.C1DockingTabPage2.Name = "C1DockingTabPage2";
+			//
+			// lbl_DEBUG
+			//
+			this.lbl_DEBUG.Location = new System.Drawing.Point(12, 1303);
+			this.lbl_DEBUG.Name = "lbl_DEBUG";
+			this.lbl_DEBUG.Size = new System.Drawing.Size(100, 20);
+			//
+			// Panel2
+			//
+			this.Panel2.Location = new System.Drawing.Point(118, 1303);
+			this.Panel2.Name = "Panel2";
+			this.Panel2.Size = new System.Drawing.Size(200, 120);
+			//
+			// rbtn_vacchk
+			//
+			this.rbtn_vacchk.Location = new System.Drawing.Point(324, 1303);
+			this.rbtn_vacchk.Name = "rbtn_vacchk";
+			this.rbtn_vacchk.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_vacchk.TabIndex = 78;
+			this.rbtn_vacchk.UseVisualStyleBackColor = true;
+			//
+			// rbtn_abt
+			//
+			this.rbtn_abt.Location = new System.Drawing.Point(450, 1303);
+			this.rbtn_abt.Name = "rbtn_abt";
+			this.rbtn_abt.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_abt.TabIndex = 79;
+			this.rbtn_abt.UseVisualStyleBackColor = true;
+			//
+			// pnl_abt_result
+			//
+			this.pnl_abt_result.Location = new System.Drawing.Point(576, 1303);
+			this.pnl_abt_result.Name = "pnl_abt_result";
+			this.pnl_abt_result.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_abt_name3
+			//
+			this.lbl_abt_name3.Location = new System.Drawing.Point(12, 1429);
+			this.lbl_abt_name3.Name = "lbl_abt_name3";
+			this.lbl_abt_name3.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_abt_name2
+			//
+			this.lbl_abt_name2.Location = new System.Drawing.Point(118, 1429);
+			this.lbl_abt_name2.Name = "lbl_abt_name2";
+			this.lbl_abt_name2.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_abt_name1
+			//
+			this.lbl_abt_name1.Location = new System.Drawing.Point(224, 1429);
+			this.lbl_abt_name1.Name = "lbl_abt_name1";
+			this.lbl_abt_name1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label13
+			//
+			this.Label13.Location = new System.Drawing.Point(330, 1429);
+			this.Label13.Name = "Label13";
+			this.Label13.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label15
+			//
+			this.Label15.Location = new System.Drawing.Point(436, 1429);
+			this.Label15.Name = "Label15";
+			this.Label15.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label24
+			//
+			this.Label24.Location = new System.Drawing.Point(542, 1429);
+			this.Label24.Name = "Label24";
+			this.Label24.Size = new System.Drawing.Size(100, 20);
+			//
+			// tbx_abt_result_val3
+			//
+			this.tbx_abt_result_val3.Location = new System.Drawing.Point(12, 1455);
+			this.tbx_abt_result_val3.Name = "tbx_abt_result_val3";
+			this.tbx_abt_result_val3.Size = new System.Drawing.Size(160, 23);
+			this.tbx_abt_result_val3.TabIndex = 87;
+			//
+			// tbx_abt_result_val2
+			//
+			this.tbx_abt_result_val2.Location = new System.Drawing.Point(178, 1455);
+			this.tbx_abt_result_val2.Name = "tbx_abt_result_val2";
+			this.tbx_abt_result_val2.Size = new System.Drawing.Size(160, 23);
+			this.tbx_abt_result_val2.TabIndex = 88;
+			//
+			// tbx_abt_result_val1
+			//
+			this.tbx_abt_result_val1.Location = new System.Drawing.Point(344, 1455);
+			this.tbx_abt_result_val1.Name = "tbx_abt_result_val1";
+			this.tbx_abt_result_val1.Size = new System.Drawing.Size(160, 23);
+			this.tbx_abt_result_val1.TabIndex = 89;
+			//
+			// Label26
+			//
+			this.Label26.Location = new System.Drawing.Point(510, 1455);
+			this.Label26.Name = "Label26";
+			this.Label26.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_abt_result3
+			//
+			this.lbl_abt_result3.Location = new System.Drawing.Point(616, 1455);
+			this.lbl_abt_result3.Name = "lbl_abt_result3";
+			this.lbl_abt_result3.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_abt_result2
+			//
+			this.lbl_abt_result2.Location = new System.Drawing.Point(12, 1484);
+			this.lbl_abt_result2.Name = "lbl_abt_result2";
+			this.lbl_abt_result2.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_abt_result1
+			//
+			this.lbl_abt_result1.Location = new System.Drawing.Point(118, 1484);
+			this.lbl_abt_result1.Name = "lbl_abt_result1";
+			this.lbl_abt_result1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label31
+			//
+			this.Label31.Location = new System.Drawing.Point(224, 1484);
+			this.Label31.Name = "Label31";
+			this.Label31.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label30
+			//
+			this.Label30.Location = new System.Drawing.Point(330, 1484);
+			this.Label30.Name = "Label30";
+			this.Label30.Size = new System.Drawing.Size(100, 20);
+			//
+			// pnl_adt1
+			//
+			this.pnl_adt1.Location = new System.Drawing.Point(436, 1484);
+			this.pnl_adt1.Name = "pnl_adt1";
+			this.pnl_adt1.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_adt2
+			//
+			this.pnl_adt2.Location = new System.Drawing.Point(12, 1610);
+			this.pnl_adt2.Name = "pnl_adt2";
+			this.pnl_adt2.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_adt3
+			//
+			this.pnl_adt3.Location = new System.Drawing.Point(218, 1610);
+			this.pnl_adt3.Name = "pnl_adt3";
+			this.pnl_adt3.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_vacchk1
+			//
+			this.pnl_vacchk1.Location = new System.Drawing.Point(424, 1610);
+			this.pnl_vacchk1.Name = "pnl_vacchk1";
+			this.pnl_vacchk1.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_vacchk2
+			//
+			this.pnl_vacchk2.Location = new System.Drawing.Point(12, 1736);
+			this.pnl_vacchk2.Name = "pnl_vacchk2";
+			this.pnl_vacchk2.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_vacchk3
+			//
+			this.pnl_vacchk3.Location = new System.Drawing.Point(218, 1736);
+			this.pnl_vacchk3.Name = "pnl_vacchk3";
+			this.pnl_vacchk3.Size = new System.Drawing.Size(200, 120);
+			//
+			// lbl_abt_info
+			//
+			this.lbl_abt_info.Location = new System.Drawing.Point(424, 1736);
+			this.lbl_abt_info.Name = "lbl_abt_info";
+			this.lbl_abt_info.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_jump_2year
+			//
+			this.lbl_jump_2year.Location = new System.Drawing.Point(530, 1736);
+			this.lbl_jump_2year.Name = "lbl_jump_2year";
+			this.lbl_jump_2year.Size = new System.Drawing.Size(100, 20);
+			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
+			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
+			//
+			// DialogVaccineAddEdit
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 1868);
+			this.Controls.Add(this.lbl_jump_2year);
+			this.Controls.Add(this.lbl_abt_info);
+			this.Controls.Add(this.pnl_vacchk3);
+			this.Controls.Add(this.pnl_vacchk2);
+			this.Controls.Add(this.pnl_vacchk1);
+			this.Controls.Add(this.pnl_adt3);
+			this.Controls.Add(this.pnl_adt2);
+			this.Controls.Add(this.pnl_adt1);
+			this.Controls.Add(this.Label30);
+			this.Controls.Add(this.Label31);
+			this.Controls.Add(this.lbl_abt_result1);
+			this.Controls.Add(this.lbl_abt_result2);
+			this.Controls.Add(this.lbl_abt_result3);
+			this.Controls.Add(this.Label26);
+			this.Controls.Add(this.tbx_abt_result_val1);
+			this.Controls.Add(this.tbx_abt_result_val2);
+			this.Controls.Add(this.tbx_abt_result_val3);
+			this.Controls.Add(this.Label24);
+			this.Controls.Add(this.Label15);
+			this.Controls.Add(this.Label13);
+			this.Controls.Add(this.lbl_abt_name1);
+			this.Controls.Add(this.lbl_abt_name2);
+			this.Controls.Add(this.lbl_abt_name3);
+			this.Controls.Add(this.pnl_abt_result);
+			this.Controls.Add(this.rbtn_abt);
+			this.Controls.Add(this.rbtn_vacchk);
+			this.Controls.Add(this.Panel2);
+			this.Controls.Add(this.lbl_DEBUG);
+			this.Controls.Add(this.C1DockingTab1);
+			this.Controls.Add(this.Label10);
+			this.Controls.Add(this.lbl_vacchk_date);
+			this.Controls.Add(this.Label11);
+			this.Controls.Add(this.Label12);
+			this.Controls.Add(this.lbl_vacchk_name2);
+			this.Controls.Add(this.lbl_vacchk_name3);
+			this.Controls.Add(this.lbl_vacchk_name1);
+			this.Controls.Add(this.lbl_vacchk_result1);
+			this.Controls.Add(this.lbl_vacchk_result2);
+			this.Controls.Add(this.lbl_vacchk_result3);
+			this.Controls.Add(this.Label21);
+			this.Controls.Add(this.Label23);
+			this.Controls.Add(this.Label22);
+			this.Controls.Add(this.cbbx_vacchk_score1);
+			this.Controls.Add(this.cbbx_vacchk_score2);
+			this.Controls.Add(this.cbbx_vacchk_score3);
+			this.Controls.Add(this.pnl_vacchk_result);
+			this.Controls.Add(this.Label19);
+			this.Controls.Add(this.Label20);
+			this.Controls.Add(this.pkscal_vacchk);
+			this.Controls.Add(this.tbx_vacchk_date_next);
+			this.Controls.Add(this.lbl_jump_3week_vacchk);
+			this.Controls.Add(this.lbl_jump_1month_vacchk);
+			this.Controls.Add(this.lbl_jump_3month_vacchk);
+			this.Controls.Add(this.lbl_jump_6month_vacchk);
+			this.Controls.Add(this.lbl_jump_1year_vacchk);
+			this.Controls.Add(this.lbl_jump_3year_vacchk);
+			this.Controls.Add(this.pnl_abt);
+			this.Controls.Add(this.Label9);
+			this.Controls.Add(this.pnl_btns);
+			this.Controls.Add(this.pnl_vac);
+			this.Controls.Add(this.lbl_consulte_date);
+			this.Controls.Add(this.btn_set_consult_date);
+			this.Controls.Add(this.lbl_jump_3year);
+			this.Controls.Add(this.lbl_jump_1year);
+			this.Controls.Add(this.lbl_jump_6month);
+			this.Controls.Add(this.lbl_jump_3month);
+			this.Controls.Add(this.lbl_jump_1month);
+			this.Controls.Add(this.lbl_jump_3week);
+			this.Controls.Add(this.btn_edit);
+			this.Controls.Add(this.Label4);
+			this.Controls.Add(this.lbl_vac_date);
+			this.Controls.Add(this.tbx_vacdate_next);
+			this.Controls.Add(this.btn_cancel);
+			this.Controls.Add(this.btn_add);
+			this.Controls.Add(this.tbx_no2);
+			this.Controls.Add(this.tbx_no1);
+			this.Controls.Add(this.tbx_lotno2);
+			this.Controls.Add(this.tbx_lotno1);
+			this.Controls.Add(this.Label8);
+			this.Controls.Add(this.Label7);
+			this.Controls.Add(this.Label6);
+			this.Controls.Add(this.Label5);
+			this.Controls.Add(this.cbbx_vacname);
+			this.Controls.Add(this.cbbx_vactype);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.lbl_vacdate_next_last);
+			this.Controls.Add(this.lbl_vacdate_next_secondlast);
+			this.Controls.Add(this.LabelEx8);
+			this.Controls.Add(this.LabelEx2);
+			this.Controls.Add(this.LabelEx3);
+			this.Controls.Add(this.lbl_vacdate_secondlast);
+			this.Controls.Add(this.lbl_vacname_last);
+			this.Controls.Add(this.lbl_vacname_secondlast);
+			this.Controls.Add(this.LabelEx7);
+			this.Controls.Add(this.Panel1);
+			this.Controls.Add(this.lbl_vacdate_last);
+			this.Controls.Add(this.LabelEx1);
+			this.Controls.Add(this.pkscal);
+			this.Controls.Add(this._kPeriodLabel);
+			this.Controls.Add(this._kSelLabel);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "DialogVaccineAddEdit";
+			this.Panel1.ResumeLayout(false);
+			this.pnl_vac.ResumeLayout(false);
+			this.pnl_btns.ResumeLayout(false);
+			this.pnl_abt.ResumeLayout(false);
+			this.pnl_vacchk_result.ResumeLayout(false);
+			this.C1DockingTab1.ResumeLayout(false);
+			this.C1DockingTabPage1.ResumeLayout(false);
+			this.C1DockingTabPage2.ResumeLayout(false);
+			this.Panel2.ResumeLayout(false);
+			this.pnl_abt_result.ResumeLayout(false);
+			this.pnl_adt1.ResumeLayout(false);
+			this.pnl_adt2.ResumeLayout(false);
+			this.pnl_adt3.ResumeLayout(false);
+			this.pnl_vacchk1.ResumeLayout(false);
+			this.pnl_vacchk2.ResumeLayout(false);
+			this.pnl_vacchk3.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

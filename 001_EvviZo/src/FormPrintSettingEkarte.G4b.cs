@@ -1,0 +1,323 @@
+using System;
+using System.Windows.Forms;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using C1.C1Report;
+using C1.Win.C1FlexGrid;
+using C1.Win.C1Command;
+using C1.C1Excel;
+using System.Data;
+using System.Data.SqlClient;
+using System.Drawing;
+using System.Drawing.Printing;
+using System.Runtime.CompilerServices;
+using System.Threading;
+using Microsoft.Win32;
+using C1.Win.C1Chart;
+using System.Diagnostics;
+
+namespace EvviZo
+{
+	public partial class FormPrintSettingEkarte
+	{
+		[System.Diagnostics.DebuggerStepThrough()]
+		private void InitializeComponent()
+		{
+			this.components = new System.ComponentModel.Container();
+			this.Panel1 = new System.Windows.Forms.Panel();
+			this.Panel2 = new System.Windows.Forms.Panel();
+			this.btn_cancel = new System.Windows.Forms.Button();
+			this.btn_print = new System.Windows.Forms.Button();
+			this.btn_preview = new System.Windows.Forms.Button();
+			this.pnl_print = new System.Windows.Forms.Panel();
+			this.gbx_msg = new System.Windows.Forms.GroupBox();
+			this.lbl_msg = new System.Windows.Forms.Label();
+			this.gbx_prt_setting = new System.Windows.Forms.GroupBox();
+			this.lbl_land = new System.Windows.Forms.Label();
+			this.btn_prt_setting = new System.Windows.Forms.Button();
+			this.lbl_paper_name = new System.Windows.Forms.Label();
+			this.lbl_prt_name = new System.Windows.Forms.Label();
+			this.Label13 = new System.Windows.Forms.Label();
+			this.Label14 = new System.Windows.Forms.Label();
+			this.Label15 = new System.Windows.Forms.Label();
+			this.lbl_msg_prtset_load = new System.Windows.Forms.Label();
+			this.cbx_print_dupe = new System.Windows.Forms.CheckBox();
+			this.gbx_comment = new System.Windows.Forms.GroupBox();
+			this.tbx_comment = new System.Windows.Forms.TextBox();
+			this.cbx_print_comment = new System.Windows.Forms.CheckBox();
+			this.cbbx_comment_title = new System.Windows.Forms.ComboBox();
+			this.Label4 = new System.Windows.Forms.Label();
+			this.cbbx_sheettype = new System.Windows.Forms.ComboBox();
+			this.GroupBox1 = new System.Windows.Forms.GroupBox();
+			this.tbx_print_ps_caution = new System.Windows.Forms.TextBox();
+			this.cbx_print_ps_caution = new System.Windows.Forms.CheckBox();
+			this.ComboBox1 = new System.Windows.Forms.ComboBox();
+			this.Label1 = new System.Windows.Forms.Label();
+			this.Label2 = new System.Windows.Forms.Label();
+			this.m_timer = new System.Windows.Forms.Timer(this.components);
+			this.Panel1.SuspendLayout();
+			this.Panel2.SuspendLayout();
+			this.pnl_print.SuspendLayout();
+			this.gbx_msg.SuspendLayout();
+			this.gbx_prt_setting.SuspendLayout();
+			this.gbx_comment.SuspendLayout();
+			this.GroupBox1.SuspendLayout();
+			this.SuspendLayout();
+			//
+			// Panel1
+			//
+			this.Panel1.Location = new System.Drawing.Point(12, 12);
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Size = new System.Drawing.Size(200, 120);
+			//
+			// Panel2
+			//
+			this.Panel2.Location = new System.Drawing.Point(218, 12);
+			this.Panel2.Name = "Panel2";
+			this.Panel2.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_cancel
+			//
+			this.btn_cancel.Location = new System.Drawing.Point(424, 12);
+			this.btn_cancel.Name = "btn_cancel";
+			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
+			this.btn_cancel.TabIndex = 2;
+			this.btn_cancel.Text = "キャンセル";
+			this.btn_cancel.UseVisualStyleBackColor = true;
+			//
+			// btn_print
+			//
+			this.btn_print.Location = new System.Drawing.Point(518, 12);
+			this.btn_print.Name = "btn_print";
+			this.btn_print.Size = new System.Drawing.Size(88, 28);
+			this.btn_print.TabIndex = 3;
+			this.btn_print.Text = "印刷";
+			this.btn_print.UseVisualStyleBackColor = true;
+			//
+			// btn_preview
+			//
+			this.btn_preview.Location = new System.Drawing.Point(612, 12);
+			this.btn_preview.Name = "btn_preview";
+			this.btn_preview.Size = new System.Drawing.Size(88, 28);
+			this.btn_preview.TabIndex = 4;
+			this.btn_preview.Text = "プレビュー";
+			this.btn_preview.UseVisualStyleBackColor = true;
+			//
+			// pnl_print
+			//
+			this.pnl_print.Location = new System.Drawing.Point(12, 138);
+			this.pnl_print.Name = "pnl_print";
+			this.pnl_print.Size = new System.Drawing.Size(200, 120);
+			//
+			// gbx_msg
+			//
+			this.gbx_msg.Location = new System.Drawing.Point(218, 138);
+			this.gbx_msg.Name = "gbx_msg";
+			this.gbx_msg.Size = new System.Drawing.Size(200, 120);
+			this.gbx_msg.TabStop = false;
+			//
+			// lbl_msg
+			//
+			this.lbl_msg.Location = new System.Drawing.Point(424, 138);
+			this.lbl_msg.Name = "lbl_msg";
+			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
+			//
+			// gbx_prt_setting
+			//
+			this.gbx_prt_setting.Location = new System.Drawing.Point(530, 138);
+			this.gbx_prt_setting.Name = "gbx_prt_setting";
+			this.gbx_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.gbx_prt_setting.TabStop = false;
+			//
+			// lbl_land
+			//
+			this.lbl_land.Location = new System.Drawing.Point(12, 264);
+			this.lbl_land.Name = "lbl_land";
+			this.lbl_land.Size = new System.Drawing.Size(100, 20);
+			//
+			// btn_prt_setting
+			//
+			this.btn_prt_setting.Location = new System.Drawing.Point(118, 264);
+			this.btn_prt_setting.Name = "btn_prt_setting";
+			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
+			this.btn_prt_setting.TabIndex = 10;
+			this.btn_prt_setting.UseVisualStyleBackColor = true;
+			//
+			// lbl_paper_name
+			//
+			this.lbl_paper_name.Location = new System.Drawing.Point(212, 264);
+			this.lbl_paper_name.Name = "lbl_paper_name";
+			this.lbl_paper_name.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_prt_name
+			//
+			this.lbl_prt_name.Location = new System.Drawing.Point(318, 264);
+			this.lbl_prt_name.Name = "lbl_prt_name";
+			this.lbl_prt_name.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label13
+			//
+			this.Label13.Location = new System.Drawing.Point(424, 264);
+			this.Label13.Name = "Label13";
+			this.Label13.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label14
+			//
+			this.Label14.Location = new System.Drawing.Point(530, 264);
+			this.Label14.Name = "Label14";
+			this.Label14.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label15
+			//
+			this.Label15.Location = new System.Drawing.Point(636, 264);
+			this.Label15.Name = "Label15";
+			this.Label15.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_msg_prtset_load
+			//
+			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(12, 298);
+			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
+			this.lbl_msg_prtset_load.Size = new System.Drawing.Size(100, 20);
+			//
+			// cbx_print_dupe
+			//
+			this.cbx_print_dupe.Location = new System.Drawing.Point(118, 298);
+			this.cbx_print_dupe.Name = "cbx_print_dupe";
+			this.cbx_print_dupe.Size = new System.Drawing.Size(120, 20);
+			this.cbx_print_dupe.TabIndex = 17;
+			this.cbx_print_dupe.UseVisualStyleBackColor = true;
+			//
+			// gbx_comment
+			//
+			this.gbx_comment.Location = new System.Drawing.Point(244, 298);
+			this.gbx_comment.Name = "gbx_comment";
+			this.gbx_comment.Size = new System.Drawing.Size(200, 120);
+			this.gbx_comment.TabStop = false;
+			//
+			// tbx_comment
+			//
+			this.tbx_comment.Location = new System.Drawing.Point(450, 298);
+			this.tbx_comment.Name = "tbx_comment";
+			this.tbx_comment.Size = new System.Drawing.Size(160, 23);
+			this.tbx_comment.TabIndex = 19;
+			//
+			// cbx_print_comment
+			//
+			this.cbx_print_comment.Location = new System.Drawing.Point(616, 298);
+			this.cbx_print_comment.Name = "cbx_print_comment";
+			this.cbx_print_comment.Size = new System.Drawing.Size(120, 20);
+			this.cbx_print_comment.TabIndex = 20;
+			this.cbx_print_comment.UseVisualStyleBackColor = true;
+			//
+			// cbbx_comment_title
+			//
+			this.cbbx_comment_title.Location = new System.Drawing.Point(12, 424);
+			this.cbbx_comment_title.Name = "cbbx_comment_title";
+			this.cbbx_comment_title.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_comment_title.TabIndex = 21;
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(178, 424);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// cbbx_sheettype
+			//
+			this.cbbx_sheettype.Location = new System.Drawing.Point(284, 424);
+			this.cbbx_sheettype.Name = "cbbx_sheettype";
+			this.cbbx_sheettype.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_sheettype.TabIndex = 23;
+			//
+			// GroupBox1
+			//
+			this.GroupBox1.Location = new System.Drawing.Point(450, 424);
+			this.GroupBox1.Name = "GroupBox1";
+			this.GroupBox1.Size = new System.Drawing.Size(200, 120);
+			this.GroupBox1.TabStop = false;
+			//
+			// tbx_print_ps_caution
+			//
+			this.tbx_print_ps_caution.Location = new System.Drawing.Point(12, 550);
+			this.tbx_print_ps_caution.Name = "tbx_print_ps_caution";
+			this.tbx_print_ps_caution.Size = new System.Drawing.Size(160, 23);
+			this.tbx_print_ps_caution.TabIndex = 25;
+			//
+			// cbx_print_ps_caution
+			//
+			this.cbx_print_ps_caution.Location = new System.Drawing.Point(178, 550);
+			this.cbx_print_ps_caution.Name = "cbx_print_ps_caution";
+			this.cbx_print_ps_caution.Size = new System.Drawing.Size(120, 20);
+			this.cbx_print_ps_caution.TabIndex = 26;
+			this.cbx_print_ps_caution.UseVisualStyleBackColor = true;
+			//
+			// ComboBox1
+			//
+			this.ComboBox1.Location = new System.Drawing.Point(304, 550);
+			this.ComboBox1.Name = "ComboBox1";
+			this.ComboBox1.Size = new System.Drawing.Size(160, 23);
+			this.ComboBox1.TabIndex = 27;
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(470, 550);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(576, 550);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// FormPrintSettingEkarte
+			//
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.ClientSize = new System.Drawing.Size(820, 585);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.ComboBox1);
+			this.Controls.Add(this.cbx_print_ps_caution);
+			this.Controls.Add(this.tbx_print_ps_caution);
+			this.Controls.Add(this.GroupBox1);
+			this.Controls.Add(this.cbbx_sheettype);
+			this.Controls.Add(this.Label4);
+			this.Controls.Add(this.cbbx_comment_title);
+			this.Controls.Add(this.cbx_print_comment);
+			this.Controls.Add(this.tbx_comment);
+			this.Controls.Add(this.gbx_comment);
+			this.Controls.Add(this.cbx_print_dupe);
+			this.Controls.Add(this.lbl_msg_prtset_load);
+			this.Controls.Add(this.Label15);
+			this.Controls.Add(this.Label14);
+			this.Controls.Add(this.Label13);
+			this.Controls.Add(this.lbl_prt_name);
+			this.Controls.Add(this.lbl_paper_name);
+			this.Controls.Add(this.btn_prt_setting);
+			this.Controls.Add(this.lbl_land);
+			this.Controls.Add(this.gbx_prt_setting);
+			this.Controls.Add(this.lbl_msg);
+			this.Controls.Add(this.gbx_msg);
+			this.Controls.Add(this.pnl_print);
+			this.Controls.Add(this.btn_preview);
+			this.Controls.Add(this.btn_print);
+			this.Controls.Add(this.btn_cancel);
+			this.Controls.Add(this.Panel2);
+			this.Controls.Add(this.Panel1);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
+			this.MaximizeBox = false;
+			this.MinimizeBox = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Name = "FormPrintSettingEkarte";
+			this.Panel1.ResumeLayout(false);
+			this.Panel2.ResumeLayout(false);
+			this.pnl_print.ResumeLayout(false);
+			this.gbx_msg.ResumeLayout(false);
+			this.gbx_prt_setting.ResumeLayout(false);
+			this.gbx_comment.ResumeLayout(false);
+			this.GroupBox1.ResumeLayout(false);
+			this.ResumeLayout(false);
+		}
+	}
+}

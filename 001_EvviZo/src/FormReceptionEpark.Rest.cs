@@ -1,0 +1,281 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	public partial class FormReceptionEpark
+	{
+		#region 画面イベント
+		private void FormReceptionEpark_Load(object sender, System.EventArgs e)
+		{
+			lbl_visitor_date.Text = DateAndTime.Today.ToString("yyyy/MM/dd");
+			lbl_warn_pastdate.Visible = false;
+			c1fg_visitor.Visible = !global::w.ag.xje();
+			c1fg_visitor_epark.Visible = global::w.ag.xje();
+			PetCheckerIn();
+		}
+
+		private void FormReceptionEpark_Shown(object sender, System.EventArgs e)
+		{
+			DispVisitorList();
+		}
+
+		private void FormReceptionEpark_Activated(object sender, System.EventArgs e)
+		{
+			if (c1tab_reception.SelectedIndex == 1) {
+				DispHospList();
+			} else {
+				DispVisitorList(DateAndTime.Today);
+			}
+		}
+		#endregion
+
+		#region 来院一覧の読み込みと表示
+		//**来院テーブル読み込み
+		private void LoadVisitorTable(DateTime date)
+		{
+			DataTable all = new DataTable();
+			string workStr = ((string)global::g.kk.ypv()) + global::w.ac.TBL_VISITOR;
+			using (SqlDataAdapter adapter = new SqlDataAdapter(workStr, global::w.ac.Q))
+			{
+				try {
+					adapter.Fill(all);
+				} catch (Exception ex) {
+					System.Windows.Forms.MessageBox.Show(ex.Message, ((string)global::g.kk.aaca()));
+				}
+			}
+			m_vTblVisitorList_All = all;
+			m_vTblVisitorList = all.Copy();
+			lbl_visitor_date.Text = date.ToString("yyyy/MM/dd");
+			lbl_warn_pastdate.Visible = date < DateAndTime.Today;
+		}
+
+		private void LoadVisitorList(DateTime date)
+		{
+			LoadVisitorTable(date);
+			VisitorListReload_at_AddButton();
+			RedrawVisitorList();
+		}
+
+		private void LoadVisitorListEpark(DateTime date)
+		{
+			LoadVisitorTable(date);
+			VisitorListReload_at_AddButton();
+			RedrawVisitorListEpark();
+		}
+
+		private void DispVisitorList_B(DateTime date)
+		{
+			LoadVisitorList(date);
+		}
+
+		private void DispVisitorList_A(DateTime date)
+		{
+			LoadVisitorListEpark(date);
+		}
+
+		//**来院一覧再描画
+		private void RedrawVisitorList()
+		{
+			FillGrid(c1fg_visitor, m_vTblVisitorList, m_oHostedButtonControlListVisitorList);
+			SetVisitorRepresentCellColor(c1fg_visitor);
+			lbl_visitor_count.Text = m_vTblVisitorList.Rows.Count.ToString();
+		}
+
+		private void RedrawVisitorListEpark()
+		{
+			FillGrid(c1fg_visitor_epark, m_vTblVisitorList, m_oHostedButtonControlListVisitorListEpark);
+			SetRepresentCellColor(c1fg_visitor_epark);
+			lbl_visitor_count.Text = m_vTblVisitorList.Rows.Count.ToString();
+		}
+
+		//**入院一覧表示
+		private void DispHospList_Sub()
+		{
+			DataTable table = cbx_contain_discharge.Checked ? m_vTblHospList : m_vTblHospListFilter;
+			FillGrid(c1fg_hosp, table, m_oHostedButtonControlListHospList);
+		}
+
+		// One grid row for each table row, one named column for each table column.
+		private static void FillGrid(C1.Win.C1FlexGrid.C1FlexGrid grid, DataTable table, System.Collections.ArrayList hosted)
+		{
+			foreach (HostedButtonControl el in hosted) {
+				el.DisposeButton();
+			}
+			hosted.Clear();
+			if (table == null) {
+				grid.Rows.Count = grid.Rows.Fixed;
+				return;
+			}
+			grid.Cols.Count = grid.Cols.Fixed + table.Columns.Count;
+			for (int c = 0; c < table.Columns.Count; c++) {
+				grid.Cols[grid.Cols.Fixed + c].Name = table.Columns[c].ColumnName;
+			}
+			grid.Rows.Count = grid.Rows.Fixed + table.Rows.Count;
+			for (int r = 0; r < table.Rows.Count; r++) {
+				for (int c = 0; c < table.Columns.Count; c++) {
+					grid[grid.Rows.Fixed + r, grid.Cols.Fixed + c] = table.Rows[r][c];
+				}
+			}
+		}
+
+		// A telephone number already among today's visitors (hyphens ignored).
+		private bool IsSameTelCore(string tel)
+		{
+			RefreshVisitorTable();
+			string wanted = (tel ?? "").Replace("-", "");
+			if (wanted.Length == 0) {
+				return false;
+			}
+			foreach (DataRow row in m_vTblVisitorList.Rows) {
+				foreach (object value in row.ItemArray) {
+					if (!Information.IsDBNull(value) && Conversions.ToString(value).Replace("-", "") == wanted) {
+						return true;
+					}
+				}
+			}
+			return false;
+		}
+		#endregion
+
+		#region 編集モード
+		private void visitorListFinishEditMode()
+		{
+			if (isRowEditMode()) {
+				init_editmode_ChangeButton(c1fg_visitor);
+			}
+			RedrawVisitorList();
+		}
+
+		private void visitorListEparkFinishEditMode()
+		{
+			if (isRowEditMode()) {
+				init_editmode_ChangeButton_Epark(c1fg_visitor_epark);
+			}
+			RedrawVisitorListEpark();
+		}
+
+		// The row's button starts editing that row; pressed again it ends the edit.
+		private void btn_Exit_Click(object sender, System.EventArgs e)
+		{
+			if (isRowEditMode()) {
+				visitorListFinishEditMode();
+			}
+			c1fg_visitor.Select(HostedRow(m_oHostedButtonControlListVisitorList, sender), 0);
+			change_editmode_ChangeButton(((string)global::g.kk.agnl()), c1fg_visitor);
+		}
+
+		private void btn_Change_Click(object sender, System.EventArgs e)
+		{
+			visitorListFinishEditMode();
+		}
+
+		private void btn_Exit_Epark_Click(object sender, System.EventArgs e)
+		{
+			if (isRowEditMode()) {
+				visitorListEparkFinishEditMode();
+			}
+			c1fg_visitor_epark.Select(HostedRow(m_oHostedButtonControlListVisitorListEpark, sender), 0);
+			change_editmode_ChangeButton_Epark(((string)global::g.kk.agnl()), c1fg_visitor_epark);
+		}
+
+		private void btn_Change_Epark_Click(object sender, System.EventArgs e)
+		{
+			visitorListEparkFinishEditMode();
+		}
+
+		private static int HostedRow(System.Collections.ArrayList hosted, object button)
+		{
+			foreach (HostedButtonControl el in hosted) {
+				if (ReferenceEquals(el.control, button)) {
+					return el.row.Index;
+				}
+			}
+			return -1;
+		}
+
+		// Only the row in edit mode is editable.
+		private void c1fg_visitor_StartEdit(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+			e.Cancel = !isRowEditMode();
+		}
+
+		private void c1fg_visitor_epark_StartEdit(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+			e.Cancel = !isRowEditMode();
+		}
+
+		// While a row is edited the selection stays on it.
+		private void c1fg_visitor_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		{
+			e.Cancel = isRowEditMode();
+		}
+
+		private void c1fg_visitor_epark_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		{
+			e.Cancel = isRowEditMode();
+		}
+
+		// Rows are not dragged while one is edited.
+		private void c1fg_visitor_epark_BeforeDragRow(object sender, C1.Win.C1FlexGrid.DragRowColEventArgs e)
+		{
+			e.Cancel = isRowEditMode();
+		}
+
+		// A double click on the karte number or the pet column starts editing that row.
+		private void c1fg_visitor_BeforeDoubleClick(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
+		{
+			C1.Win.C1FlexGrid.C1FlexGrid c1fg = ((C1.Win.C1FlexGrid.C1FlexGrid)sender);
+			int row = c1fg.MouseRow;
+			int col = c1fg.MouseCol;
+			if (row < c1fg.Rows.Fixed || row > c1fg.Rows.Count - 1 || isRowEditMode()) {
+				return;
+			}
+			if (col == c1fg.Cols[(string)global::g.kk.yxb()].Index) {
+				e.Cancel = true;
+				change_editmode_ChangeButton((string)global::g.kk.yxb(), c1fg);
+			} else if (col == c1fg.Cols[(string)global::g.kk.agnl()].Index) {
+				change_editmode_ChangeButton((string)global::g.kk.agnl(), c1fg);
+			}
+		}
+		#endregion
+
+		#region チェックボックス・ボタン
+		private void cbx_contain_discharge_CheckedChanged(object sender, System.EventArgs e)
+		{
+			DispHospList_Sub();
+		}
+
+		// Auto reload: the visitor list is read again every minute.
+		private void cbx_autoreload_CheckedChanged(object sender, System.EventArgs e)
+		{
+			if (Wait_Timer_VisitorList == null) {
+				PetCheckerIn();
+			}
+			Wait_Timer_VisitorList.Interval = 60000;
+			Wait_Timer_VisitorList.Enabled = cbx_autoreload.Checked;
+			cbx_autoreload_gray.Visible = !cbx_autoreload.Checked;
+		}
+
+		private void waitTimer_VisitorList_Tick(object sender, System.EventArgs e)
+		{
+			if (!isRowEditMode()) {
+				DispVisitorList();
+			}
+		}
+
+		// Another day's list: the calendar writes the chosen day into TextBox1.
+		private void btn_visitor_date_Click(object sender, System.EventArgs e)
+		{
+			TextBox1.Text = "";
+			FormCalendar dlg = new FormCalendar(btn_visitor_date.PointToScreen(new System.Drawing.Point(0, btn_visitor_date.Height)), ref TextBox1);
+			dlg.FormClosed += FormCalendar_FormClosed;
+			dlg.Show(this);
+		}
+		#endregion
+	}
+}

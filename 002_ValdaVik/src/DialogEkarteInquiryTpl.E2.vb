@@ -1,0 +1,249 @@
+' DialogEkarteInquiryTpl: names its pieces use and none declares. RS and Ea are the hidden table W.ap, Util hands on to W.W and W.ad.
+Partial Public Class DialogEkarteInquiryTpl
+    Private NotInheritable Class RS
+        Friend Shared ReadOnly Property CBnrItbDellCol() As String
+            Get
+                Return Global.W.ap.CBnrItbDellCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbIdCol() As String
+            Get
+                Return Global.W.ap.CBnrItbIdCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbInsertFilter() As String
+            Get
+                Return Global.W.ap.CBnrItbInsertFilter()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbO() As String
+            Get
+                Return Global.W.ap.CBnrItbO()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbScolName() As String
+            Get
+                Return Global.W.ap.CBnrItbScolName()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbTCol() As String
+            Get
+                Return Global.W.ap.CBnrItbTCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbTWhere() As String
+            Get
+                Return Global.W.ap.CBnrItbTWhere()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CBnrItbTplCol() As String
+            Get
+                Return Global.W.ap.CBnrItbTplCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CGridNameCol() As String
+            Get
+                Return Global.W.ap.CGridNameCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CGridTplCol() As String
+            Get
+                Return Global.W.ap.CGridTplCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property Comma() As String
+            Get
+                Return Global.W.ap.Comma()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property InBnrItbEnd() As String
+            Get
+                Return Global.W.ap.InBnrItbEnd()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property InBnrItbScolName() As String
+            Get
+                Return Global.W.ap.InBnrItbScolName()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property InBnrItbT() As String
+            Get
+                Return Global.W.ap.InBnrItbT()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property InBnrItbTCol() As String
+            Get
+                Return Global.W.ap.InBnrItbTCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property InBnrItbTplCol() As String
+            Get
+                Return Global.W.ap.InBnrItbTplCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property InBnrItbValues() As String
+            Get
+                Return Global.W.ap.InBnrItbValues()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property Quote() As String
+            Get
+                Return Global.W.ap.Quote()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property QuoteComma() As String
+            Get
+                Return Global.W.ap.QuoteComma()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property ScBnrItbTCol() As String
+            Get
+                Return Global.W.ap.ScBnrItbTCol()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property DeleteFrom() As String
+            Get
+                Return Global.W.ap.DeleteFrom()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property WhereIdIn() As String
+            Get
+                Return Global.W.ap.WhereIdIn()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class Ea
+        Friend Shared ReadOnly Property AttentionCapital() As String
+            Get
+                Return Global.W.ap.AttentionCapital()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CancelSubmit() As String
+            Get
+                Return Global.W.ap.CancelSubmit()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CheckDeleteSelection() As String
+            Get
+                Return Global.W.ap.CheckDeleteSelection()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property CheckSelection() As String
+            Get
+                Return Global.W.ap.CheckSelection()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property ConfirmDelete() As String
+            Get
+                Return Global.W.ap.ConfirmDelete()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property DeleteCompleted() As String
+            Get
+                Return Global.W.ap.DeleteCompleted()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property DeletePane1() As String
+            Get
+                Return Global.W.ap.DeletePane1()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property DeletePane2() As String
+            Get
+                Return Global.W.ap.DeletePane2()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property DemagedData() As String
+            Get
+                Return Global.W.ap.DemagedData()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property EditTargetSelectionMessage() As String
+            Get
+                Return Global.W.ap.EditTargetSelectionMessage()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property NemRegisterCompleted() As String
+            Get
+                Return Global.W.ap.NemRegisterCompleted()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property NemUpdateCompleted() As String
+            Get
+                Return Global.W.ap.NemUpdateCompleted()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property OKCancel() As String
+            Get
+                Return Global.W.ap.OKCancel()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property OperatorEqual() As String
+            Get
+                Return Global.W.ap.OperatorEqual()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property OrderAsc() As String
+            Get
+                Return Global.W.ap.OrderAsc()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property SecondryCloseConfirmation() As String
+            Get
+                Return Global.W.ap.SecondryCloseConfirmation()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property UpdateConfirmation() As String
+            Get
+                Return Global.W.ap.UpdateConfirmation()
+            End Get
+        End Property
+    End Class
+    ''' <summary>
+    ''' 見積区分一覧の削除SQL (対象IDがなければ空文字)
+    ''' </summary>
+    Private Function gDeleteKeyCreate(ByVal ids As List(Of Integer)) As String
+        If ids.Count = 0 Then Return String.Empty
+        Return RS.DeleteFrom & Util.DbConfig.DbPrefix & RS.WhereIdIn & String.Join(RS.Comma, ids.ConvertAll(Function(id) CStr(id))) & RS.InBnrItbEnd
+    End Function
+    ''' <summary>
+    ''' 画面上にない見積区分一覧の削除SQL (対象IDがなければ空文字)
+    ''' </summary>
+    Private Function gDeleteSortKeyCreate(ByVal ids As List(Of Integer)) As String
+        Return gDeleteKeyCreate(ids)
+    End Function
+    Private NotInheritable Class Util
+        Friend NotInheritable Class DbConfig
+            Friend Shared ReadOnly Property ConnectionString() As String
+                Get
+                    Return Global.W.ad.W
+                End Get
+            End Property
+            Friend Shared ReadOnly Property DbPrefix() As String
+                Get
+                    Return Global.W.ap.InquiryTplDbPrefix()
+                End Get
+            End Property
+        End Class
+        Friend NotInheritable Class CommonFunc
+            Friend Shared Sub EraseNotice()
+                Global.W.W.EraseNotice()
+            End Sub
+            Friend Shared Sub ShowNotice(msg As String, parent As Form)
+                Global.W.W.ShowNotice(msg, parent)
+            End Sub
+            Friend Shared Sub SelectNearRow(idx As Integer, c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
+                Global.W.W.SelectNearRow(idx, c1fg)
+            End Sub
+            Friend Shared Sub SetC1FlexGridBase(c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
+                Global.W.W.SetC1FlexGridBase(c1fg)
+            End Sub
+            Friend Shared Sub SetC1RowGlyph(c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
+                Global.W.W.SetC1RowGlyph(c1fg)
+            End Sub
+            Friend Shared Sub TextBoxReadOnly(tbx As TextBox)
+                Global.W.W.TextBoxReadOnly(tbx)
+            End Sub
+        End Class
+    End Class
+End Class

@@ -1,0 +1,19 @@
+Partial Public Class DialogPvntKyokenCo
+
+    ''' <summary>
+    ''' 接続文字列とテーブル名 (W.ad) の別名
+    ''' </summary>
+    Private NotInheritable Class DB
+        Friend Shared ReadOnly Property W As String
+            Get
+                Return Global.W.ad.W
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_PRT_SETTING As String
+            Get
+                Return Global.W.ad.MST_PRT_SETTING
+            End Get
+        End Property
+    End Class
+
+End Class

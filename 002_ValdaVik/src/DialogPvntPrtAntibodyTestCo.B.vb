@@ -1,0 +1,38 @@
+Partial Public Class DialogPvntPrtAntibodyTestCo
+
+    ''' <summary>
+    ''' 抗体検査コメントのテーブル
+    ''' </summary>
+    Private Const TestCoTable As String = "MST_PVNT_PRT_ABT_CO"
+
+    ''' <summary>
+    ''' 接続文字列
+    ''' </summary>
+    Private Shared ReadOnly Property PC As String
+        Get
+            Return W.ad.W
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' 共通処理 (W.W) の別名
+    ''' </summary>
+    Private NotInheritable Class UiUtil
+        Friend Shared Sub SetC1FlexGridBase(ByVal flex As C1.Win.C1FlexGrid.C1FlexGrid)
+            W.W.SetC1FlexGridBase(flex)
+        End Sub
+        Friend Shared Sub SetC1RowGlyph(ByVal flex As C1.Win.C1FlexGrid.C1FlexGrid)
+            W.W.SetC1RowGlyph(flex)
+        End Sub
+        Friend Shared Sub SelectNearRow(ByVal idx As Integer, ByVal flex As C1.Win.C1FlexGrid.C1FlexGrid)
+            W.W.SelectNearRow(idx, flex)
+        End Sub
+        Friend Shared Sub EraseNotice()
+            W.W.EraseNotice()
+        End Sub
+        Friend Shared Sub ShowNotice(ByVal msg As String, ByVal parent As Form)
+            W.W.ShowNotice(msg, parent)
+        End Sub
+    End Class
+
+End Class

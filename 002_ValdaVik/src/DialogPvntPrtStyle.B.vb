@@ -1,0 +1,115 @@
+Partial Class DialogPvntPrtStyle
+
+    ''' <summary>
+    ''' デザイナーの初期化 (このダイアログでは aaa)
+    ''' </summary>
+    Private Sub InitializeComponent()
+        aaa()
+    End Sub
+
+    ''' <summary>
+    ''' フォームのコンポーネント (破棄用)
+    ''' </summary>
+    Friend ReadOnly Property zy As System.ComponentModel.IContainer
+        Get
+            Return components
+        End Get
+    End Property
+
+    Partial Friend Class Ύ
+        Friend Shared Sub Ћ(a As Object)
+            DisposeObject(a)
+        End Sub
+        Friend Shared Sub Ћ(a As Object, b As Boolean)
+            DirectCast(a, DialogPvntPrtStyle).Dispose(b)
+        End Sub
+    End Class
+
+#Region "定数"
+
+    '次のコントロールへ
+    Private Const ConstSendKeysNext As String = "{TAB}"
+
+    'メッセージ (W.ap)
+    Private Shared ReadOnly ConstMSGBOXTitle As String = W.ap.PrtStyle_ConstMSGBOXTitle()
+    Private NotInheritable Class Messages
+        Friend Shared ReadOnly Msg_I013 As String = W.ap.PrtStyle_Msg_I013()
+    End Class
+
+    ''' <summary>
+    ''' 接続文字列とテーブル名 (W.ad)
+    ''' </summary>
+    Private NotInheritable Class ConstDB
+        Friend Shared ReadOnly Property ConnectionString As String
+            Get
+                Return W.ad.W
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_PRT_SETTING As String
+            Get
+                Return W.ad.MST_PRT_SETTING
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_PRT_POS As String
+            Get
+                Return W.ad.MST_PRT_POS
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' MST_PRT_SETTING の列 (各用紙の設定: 部数・両面・色・切り取りを1桁ずつ並べた文字列)
+    ''' </summary>
+    Private NotInheritable Class PRT_SETTING_Element
+        Friend Const vac_style As String = "vac_style"
+        Friend Const filaria_style As String = "filaria_style"
+        Friend Const fila_kensa_style As String = "fila_kensa_style"
+        Friend Const kyoken_style As String = "kyoken_style"
+        Friend Const neko_kensa_style As String = "neko_kensa_style"
+        Friend Const kyoken_postpone_style As String = "kyoken_postpone_style"
+    End Class
+
+    ''' <summary>
+    ''' MST_PRT_POS の列 (印字位置 "x,y")
+    ''' </summary>
+    Private NotInheritable Class PRT_POS_Element
+        Friend Const sLocations As String = "sLocations"
+    End Class
+
+    ''' <summary>
+    ''' SQL文の組み立て
+    ''' </summary>
+    Private NotInheritable Class SQL
+        '1つ目の列 (4桁)、以降の列 (3桁・4桁)
+        Friend Const SET_FORMAT_FIRST As String = "{0} = '{1}{2}{3}{4}'"
+        Friend Const SET_FORMAT_3 As String = ", {0} = '{1}{2}{3}'"
+        Friend Const SET_FORMAT_4 As String = ", {0} = '{1}{2}{3}{4}'"
+
+        Friend Shared Function [Select](strTable As String) As String
+            Return W.W.SQL_SELECT_ALL & strTable
+        End Function
+
+        Friend Shared Function Update(strTable As String) As String
+            Return "UPDATE " & strTable & " SET "
+        End Function
+
+        ''' <summary>
+        ''' 全行の列に値を入れるUPDATE文 (値の ' は '' にする)
+        ''' </summary>
+        Friend Shared Function Update(strTable As String, values As String(), ParamArray columns As String()) As String
+            Dim sb As New System.Text.StringBuilder(Update(strTable))
+            For n As Integer = 0 To columns.Length - 1
+                If n > 0 Then sb.Append(", ")
+                sb.Append(columns(n) & " = '" & values(n).Replace("'", "''") & "'")
+            Next
+            Return sb.ToString()
+        End Function
+
+        Friend Shared Function Where(strCondition As String) As String
+            Return If(strCondition = "", "", " WHERE " & strCondition)
+        End Function
+    End Class
+
+#End Region
+
+End Class

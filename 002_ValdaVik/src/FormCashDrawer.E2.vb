@@ -1,0 +1,204 @@
+' FormCashDrawer: names its pieces use and none declares. Strings are the hidden table W.ap; connection, tables and registry names W.ad.
+Partial Class FormCashDrawer
+    Private NotInheritable Class DB
+        Friend Shared ReadOnly Property ConnectionString() As String
+            Get
+                Return Global.W.ad.W
+            End Get
+        End Property
+        Friend Shared ReadOnly Property TBL_MASTER() As String
+            Get
+                Return Global.W.ap.TBL_MASTER()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property TBL_SETTING() As String
+            Get
+                Return Global.W.ap.TBL_SETTING()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property TBL_PRINTER() As String
+            Get
+                Return Global.W.ap.TBL_PRINTER()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property MST_ND() As String
+            Get
+                Return Global.W.ad.MST_ND
+            End Get
+        End Property
+        Friend Shared ReadOnly Property REG_NAME_PORT_CASHDRAWER() As String
+            Get
+                Return Global.W.ad.REG_NAME_PORT_CASHDRAWER
+            End Get
+        End Property
+        Friend Shared ReadOnly Property REG_NAME_PORT_CUSTDISP() As String
+            Get
+                Return Global.W.ad.REG_NAME_PORT_CUSTDISP
+            End Get
+        End Property
+        Friend Shared ReadOnly Property REG_NAME_PORT_ND1() As String
+            Get
+                Return Global.W.ad.REG_NAME_PORT_ND1
+            End Get
+        End Property
+        Friend Shared ReadOnly Property REG_NAME_PORT_ND2() As String
+            Get
+                Return Global.W.ad.REG_NAME_PORT_ND2
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class TBLFLD
+        Friend Shared ReadOnly Property f_marbnum() As String
+            Get
+                Return Global.W.ap.f_marbnum()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property f_marval() As String
+            Get
+                Return Global.W.ap.f_marval()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property f_note() As String
+            Get
+                Return Global.W.ap.f_note()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property codename() As String
+            Get
+                Return Global.W.ap.codename()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class CODE
+        Friend Shared ReadOnly Property cashdrawer() As String
+            Get
+                Return Global.W.ap.cashdrawer()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property reportprinter() As String
+            Get
+                Return Global.W.ap.reportprinter()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class MSG
+        Friend Shared ReadOnly Property confirm_save() As String
+            Get
+                Return Global.W.ap.confirm_save()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property confirm_save_title() As String
+            Get
+                Return Global.W.ap.confirm_save_title()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property cannot_save_db() As String
+            Get
+                Return Global.W.ap.cannot_save_db()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property save_erroe_title() As String
+            Get
+                Return Global.W.ap.save_erroe_title()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property not_choose() As String
+            Get
+                Return Global.W.ap.not_choose()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property cannot_choose() As String
+            Get
+                Return Global.W.ap.cannot_choose()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class REG
+        Friend Shared ReadOnly Property CashDrawer() As String
+            Get
+                Return Global.W.ap.CashDrawer()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property flag() As String
+            Get
+                Return Global.W.ap.flag()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property framework() As String
+            Get
+                Return Global.W.ap.framework()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property RedPC415SerialPort() As String
+            Get
+                Return Global.W.ap.RedPC415SerialPort()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property key_app() As String
+            Get
+                Return Global.W.ap.key_app()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property ptr_app() As String
+            Get
+                Return Global.W.ap.ptr_app()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class flag
+        Friend Shared ReadOnly Property [True]() As String
+            Get
+                Return Global.W.ap.flag_True()
+            End Get
+        End Property
+        Friend Shared ReadOnly Property [False]() As String
+            Get
+                Return Global.W.ap.flag_False()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class KBN_FRAMEWORK
+        Friend Shared ReadOnly Property FW_DSM_36SUS2() As String
+            Get
+                Return Global.W.ap.FW_DSM_36SUS2()
+            End Get
+        End Property
+    End Class
+    Private NotInheritable Class CldrPnlConst
+        Friend Shared ReadOnly Property FrameWorkChangeConfig() As String
+            Get
+                Return Global.W.ap.FrameWorkChangeConfig()
+            End Get
+        End Property
+    End Class
+    Friend Shared ReadOnly Property port_no_default() As String
+        Get
+            Return Global.W.ap.port_no_default()
+        End Get
+    End Property
+    Friend Shared ReadOnly Property DEVICE_MANAGER() As String
+        Get
+            Return Global.W.ap.DEVICE_MANAGER()
+        End Get
+    End Property
+    Friend Shared ReadOnly Property PCK7CommonName() As String
+        Get
+            Return Global.W.ap.PCK7CommonName()
+        End Get
+    End Property
+    Friend Shared ReadOnly Property EnvironmentName() As String
+        Get
+            Return Global.W.ap.EnvironmentName()
+        End Get
+    End Property
+    Friend Shared ReadOnly Property SystemWindowsName() As String
+        Get
+            Return Global.W.ap.SystemWindowsName()
+        End Get
+    End Property
+    Friend Shared ReadOnly Property FormsName() As String
+        Get
+            Return Global.W.ap.FormsName()
+        End Get
+    End Property
+End Class
