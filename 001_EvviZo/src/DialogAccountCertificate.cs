@@ -1,3 +1,4 @@
+using SystemSetting = global::w.ag;
 namespace EvviZo {
     using System;
     using System.Drawing;

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using System.Data;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -135,13 +137,13 @@ namespace EvviZo
 			//
 			// pnl_parasite_1
 			//
-			this.pnl_parasite_1.Location = new System.Drawing.Point(496, 46);
+			this.pnl_parasite_1.Location = new System.Drawing.Point(12, 75);
 			this.pnl_parasite_1.Name = "pnl_parasite_1";
-			this.pnl_parasite_1.Size = new System.Drawing.Size(200, 120);
+			this.pnl_parasite_1.Size = new System.Drawing.Size(372, 71);
 			//
 			// rbtn_parasite_1_none
 			//
-			this.rbtn_parasite_1_none.Location = new System.Drawing.Point(12, 172);
+			this.rbtn_parasite_1_none.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_parasite_1_none.Name = "rbtn_parasite_1_none";
 			this.rbtn_parasite_1_none.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_parasite_1_none.TabIndex = 12;
@@ -149,7 +151,7 @@ namespace EvviZo
 			//
 			// rbtn_parasite_1_val2
 			//
-			this.rbtn_parasite_1_val2.Location = new System.Drawing.Point(138, 172);
+			this.rbtn_parasite_1_val2.Location = new System.Drawing.Point(130, 18);
 			this.rbtn_parasite_1_val2.Name = "rbtn_parasite_1_val2";
 			this.rbtn_parasite_1_val2.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_parasite_1_val2.TabIndex = 13;
@@ -157,7 +159,7 @@ namespace EvviZo
 			//
 			// rbtn_parasite_1_val1
 			//
-			this.rbtn_parasite_1_val1.Location = new System.Drawing.Point(264, 172);
+			this.rbtn_parasite_1_val1.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_parasite_1_val1.Name = "rbtn_parasite_1_val1";
 			this.rbtn_parasite_1_val1.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_parasite_1_val1.TabIndex = 14;
@@ -165,13 +167,13 @@ namespace EvviZo
 			//
 			// pnl_parasite_2
 			//
-			this.pnl_parasite_2.Location = new System.Drawing.Point(390, 172);
+			this.pnl_parasite_2.Location = new System.Drawing.Point(390, 75);
 			this.pnl_parasite_2.Name = "pnl_parasite_2";
-			this.pnl_parasite_2.Size = new System.Drawing.Size(200, 120);
+			this.pnl_parasite_2.Size = new System.Drawing.Size(372, 71);
 			//
 			// rbtn_parasite_2_none
 			//
-			this.rbtn_parasite_2_none.Location = new System.Drawing.Point(596, 172);
+			this.rbtn_parasite_2_none.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_parasite_2_none.Name = "rbtn_parasite_2_none";
 			this.rbtn_parasite_2_none.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_parasite_2_none.TabIndex = 16;
@@ -179,7 +181,7 @@ namespace EvviZo
 			//
 			// rbtn_parasite_2_val2
 			//
-			this.rbtn_parasite_2_val2.Location = new System.Drawing.Point(12, 298);
+			this.rbtn_parasite_2_val2.Location = new System.Drawing.Point(130, 18);
 			this.rbtn_parasite_2_val2.Name = "rbtn_parasite_2_val2";
 			this.rbtn_parasite_2_val2.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_parasite_2_val2.TabIndex = 17;
@@ -187,7 +189,7 @@ namespace EvviZo
 			//
 			// rbtn_parasite_2_val1
 			//
-			this.rbtn_parasite_2_val1.Location = new System.Drawing.Point(138, 298);
+			this.rbtn_parasite_2_val1.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_parasite_2_val1.Name = "rbtn_parasite_2_val1";
 			this.rbtn_parasite_2_val1.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_parasite_2_val1.TabIndex = 18;
@@ -195,13 +197,13 @@ namespace EvviZo
 			//
 			// pnl_digest
 			//
-			this.pnl_digest.Location = new System.Drawing.Point(264, 298);
+			this.pnl_digest.Location = new System.Drawing.Point(12, 152);
 			this.pnl_digest.Name = "pnl_digest";
-			this.pnl_digest.Size = new System.Drawing.Size(200, 120);
+			this.pnl_digest.Size = new System.Drawing.Size(372, 71);
 			//
 			// rbtn_digest_none
 			//
-			this.rbtn_digest_none.Location = new System.Drawing.Point(470, 298);
+			this.rbtn_digest_none.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_digest_none.Name = "rbtn_digest_none";
 			this.rbtn_digest_none.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_digest_none.TabIndex = 20;
@@ -209,7 +211,7 @@ namespace EvviZo
 			//
 			// rbtn_digest_val2
 			//
-			this.rbtn_digest_val2.Location = new System.Drawing.Point(596, 298);
+			this.rbtn_digest_val2.Location = new System.Drawing.Point(130, 18);
 			this.rbtn_digest_val2.Name = "rbtn_digest_val2";
 			this.rbtn_digest_val2.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_digest_val2.TabIndex = 21;
@@ -217,7 +219,7 @@ namespace EvviZo
 			//
 			// rbtn_digest_val1
 			//
-			this.rbtn_digest_val1.Location = new System.Drawing.Point(12, 424);
+			this.rbtn_digest_val1.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_digest_val1.Name = "rbtn_digest_val1";
 			this.rbtn_digest_val1.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_digest_val1.TabIndex = 22;
@@ -225,13 +227,13 @@ namespace EvviZo
 			//
 			// pnl_ent_bact
 			//
-			this.pnl_ent_bact.Location = new System.Drawing.Point(138, 424);
+			this.pnl_ent_bact.Location = new System.Drawing.Point(390, 152);
 			this.pnl_ent_bact.Name = "pnl_ent_bact";
-			this.pnl_ent_bact.Size = new System.Drawing.Size(200, 120);
+			this.pnl_ent_bact.Size = new System.Drawing.Size(372, 71);
 			//
 			// rbtn_ent_bact_none
 			//
-			this.rbtn_ent_bact_none.Location = new System.Drawing.Point(344, 424);
+			this.rbtn_ent_bact_none.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_ent_bact_none.Name = "rbtn_ent_bact_none";
 			this.rbtn_ent_bact_none.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ent_bact_none.TabIndex = 24;
@@ -239,7 +241,7 @@ namespace EvviZo
 			//
 			// rbtn_ent_bact_val2
 			//
-			this.rbtn_ent_bact_val2.Location = new System.Drawing.Point(470, 424);
+			this.rbtn_ent_bact_val2.Location = new System.Drawing.Point(130, 18);
 			this.rbtn_ent_bact_val2.Name = "rbtn_ent_bact_val2";
 			this.rbtn_ent_bact_val2.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ent_bact_val2.TabIndex = 25;
@@ -247,7 +249,7 @@ namespace EvviZo
 			//
 			// rbtn_ent_bact_val1
 			//
-			this.rbtn_ent_bact_val1.Location = new System.Drawing.Point(596, 424);
+			this.rbtn_ent_bact_val1.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_ent_bact_val1.Name = "rbtn_ent_bact_val1";
 			this.rbtn_ent_bact_val1.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ent_bact_val1.TabIndex = 26;
@@ -255,7 +257,7 @@ namespace EvviZo
 			//
 			// btn_edit
 			//
-			this.btn_edit.Location = new System.Drawing.Point(12, 550);
+			this.btn_edit.Location = new System.Drawing.Point(12, 229);
 			this.btn_edit.Name = "btn_edit";
 			this.btn_edit.Size = new System.Drawing.Size(88, 28);
 			this.btn_edit.TabIndex = 27;
@@ -264,13 +266,13 @@ namespace EvviZo
 			//
 			// pnl_result
 			//
-			this.pnl_result.Location = new System.Drawing.Point(106, 550);
+			this.pnl_result.Location = new System.Drawing.Point(106, 229);
 			this.pnl_result.Name = "pnl_result";
 			this.pnl_result.Size = new System.Drawing.Size(200, 120);
 			//
 			// rbtn_abnormal
 			//
-			this.rbtn_abnormal.Location = new System.Drawing.Point(312, 550);
+			this.rbtn_abnormal.Location = new System.Drawing.Point(312, 229);
 			this.rbtn_abnormal.Name = "rbtn_abnormal";
 			this.rbtn_abnormal.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_abnormal.TabIndex = 29;
@@ -278,7 +280,7 @@ namespace EvviZo
 			//
 			// rbtn_normal
 			//
-			this.rbtn_normal.Location = new System.Drawing.Point(438, 550);
+			this.rbtn_normal.Location = new System.Drawing.Point(438, 229);
 			this.rbtn_normal.Name = "rbtn_normal";
 			this.rbtn_normal.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_normal.TabIndex = 30;
@@ -286,71 +288,83 @@ namespace EvviZo
 			//
 			// Label5
 			//
-			this.Label5.Location = new System.Drawing.Point(564, 550);
+			this.Label5.Location = new System.Drawing.Point(564, 229);
 			this.Label5.Name = "Label5";
 			this.Label5.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label6
 			//
-			this.Label6.Location = new System.Drawing.Point(670, 550);
+			this.Label6.Location = new System.Drawing.Point(670, 229);
 			this.Label6.Name = "Label6";
 			this.Label6.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label7
 			//
-			this.Label7.Location = new System.Drawing.Point(12, 676);
+			this.Label7.Location = new System.Drawing.Point(12, 355);
 			this.Label7.Name = "Label7";
 			this.Label7.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label8
 			//
-			this.Label8.Location = new System.Drawing.Point(118, 676);
+			this.Label8.Location = new System.Drawing.Point(118, 355);
 			this.Label8.Name = "Label8";
 			this.Label8.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label10
 			//
-			this.Label10.Location = new System.Drawing.Point(224, 676);
+			this.Label10.Location = new System.Drawing.Point(224, 355);
 			this.Label10.Name = "Label10";
 			this.Label10.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_parasite_1
 			//
-			this.tbx_parasite_1.Location = new System.Drawing.Point(330, 676);
+			this.tbx_parasite_1.Location = new System.Drawing.Point(130, 42);
 			this.tbx_parasite_1.Name = "tbx_parasite_1";
 			this.tbx_parasite_1.Size = new System.Drawing.Size(160, 23);
 			this.tbx_parasite_1.TabIndex = 36;
 			//
 			// tbx_parasite_2
 			//
-			this.tbx_parasite_2.Location = new System.Drawing.Point(496, 676);
+			this.tbx_parasite_2.Location = new System.Drawing.Point(130, 42);
 			this.tbx_parasite_2.Name = "tbx_parasite_2";
 			this.tbx_parasite_2.Size = new System.Drawing.Size(160, 23);
 			this.tbx_parasite_2.TabIndex = 37;
 			//
 			// tbx_digest
 			//
-			this.tbx_digest.Location = new System.Drawing.Point(12, 705);
+			this.tbx_digest.Location = new System.Drawing.Point(130, 42);
 			this.tbx_digest.Name = "tbx_digest";
 			this.tbx_digest.Size = new System.Drawing.Size(160, 23);
 			this.tbx_digest.TabIndex = 38;
 			//
 			// tbx_ent_bact
 			//
-			this.tbx_ent_bact.Location = new System.Drawing.Point(178, 705);
+			this.tbx_ent_bact.Location = new System.Drawing.Point(130, 42);
 			this.tbx_ent_bact.Name = "tbx_ent_bact";
 			this.tbx_ent_bact.Size = new System.Drawing.Size(160, 23);
 			this.tbx_ent_bact.TabIndex = 39;
+			this.pnl_parasite_1.Controls.Add(this.rbtn_parasite_1_none);
+			this.pnl_parasite_1.Controls.Add(this.rbtn_parasite_1_val2);
+			this.pnl_parasite_1.Controls.Add(this.rbtn_parasite_1_val1);
+			this.pnl_parasite_2.Controls.Add(this.rbtn_parasite_2_none);
+			this.pnl_parasite_2.Controls.Add(this.rbtn_parasite_2_val2);
+			this.pnl_parasite_2.Controls.Add(this.rbtn_parasite_2_val1);
+			this.pnl_digest.Controls.Add(this.rbtn_digest_none);
+			this.pnl_digest.Controls.Add(this.rbtn_digest_val2);
+			this.pnl_digest.Controls.Add(this.rbtn_digest_val1);
+			this.pnl_ent_bact.Controls.Add(this.rbtn_ent_bact_none);
+			this.pnl_ent_bact.Controls.Add(this.rbtn_ent_bact_val2);
+			this.pnl_ent_bact.Controls.Add(this.rbtn_ent_bact_val1);
+			this.pnl_parasite_1.Controls.Add(this.tbx_parasite_1);
+			this.pnl_parasite_2.Controls.Add(this.tbx_parasite_2);
+			this.pnl_digest.Controls.Add(this.tbx_digest);
+			this.pnl_ent_bact.Controls.Add(this.tbx_ent_bact);
 			//
 			// DialogBenExamAddEdit
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 740);
-			this.Controls.Add(this.tbx_ent_bact);
-			this.Controls.Add(this.tbx_digest);
-			this.Controls.Add(this.tbx_parasite_2);
-			this.Controls.Add(this.tbx_parasite_1);
+			this.ClientSize = new System.Drawing.Size(820, 387);
 			this.Controls.Add(this.Label10);
 			this.Controls.Add(this.Label8);
 			this.Controls.Add(this.Label7);
@@ -360,21 +374,9 @@ namespace EvviZo
 			this.Controls.Add(this.rbtn_abnormal);
 			this.Controls.Add(this.pnl_result);
 			this.Controls.Add(this.btn_edit);
-			this.Controls.Add(this.rbtn_ent_bact_val1);
-			this.Controls.Add(this.rbtn_ent_bact_val2);
-			this.Controls.Add(this.rbtn_ent_bact_none);
 			this.Controls.Add(this.pnl_ent_bact);
-			this.Controls.Add(this.rbtn_digest_val1);
-			this.Controls.Add(this.rbtn_digest_val2);
-			this.Controls.Add(this.rbtn_digest_none);
 			this.Controls.Add(this.pnl_digest);
-			this.Controls.Add(this.rbtn_parasite_2_val1);
-			this.Controls.Add(this.rbtn_parasite_2_val2);
-			this.Controls.Add(this.rbtn_parasite_2_none);
 			this.Controls.Add(this.pnl_parasite_2);
-			this.Controls.Add(this.rbtn_parasite_1_val1);
-			this.Controls.Add(this.rbtn_parasite_1_val2);
-			this.Controls.Add(this.rbtn_parasite_1_none);
 			this.Controls.Add(this.pnl_parasite_1);
 			this.Controls.Add(this.Label17);
 			this.Controls.Add(this.tbx_notes);
@@ -398,6 +400,10 @@ namespace EvviZo
 			this.pnl_ent_bact.ResumeLayout(false);
 			this.pnl_result.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void DialogBenExamAddEdit_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using System.ComponentModel;
@@ -180,6 +181,46 @@ namespace EvviZo
 			this.Name = "DialogConsultCommentAddEdit";
 			this.GroupBox1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void tbx_anamnesis_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void tbx_copy_MouseClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_MouseMove(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_MouseUp(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_MouseDown(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_paste_MouseClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_undo_MouseClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_last_do_MouseClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void DialogConsultCommentAddEdit_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_subject_KeyPress(object sender, KeyPressEventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic;
 using System;
 using System.ComponentModel;
 using System.Diagnostics;
@@ -81,6 +84,10 @@ namespace EvviZo
 			this.Name = "DialogConsultHistoryDelete";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void DialogConsultHistoryDelete_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

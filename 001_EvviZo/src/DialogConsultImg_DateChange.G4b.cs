@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using System.Data;
@@ -130,6 +131,34 @@ namespace EvviZo
 			this.Name = "DialogConsultImg_DateChange";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void tbx_consult_date_dest_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_consult_date_dest_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_consult_date_dest_calendar_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_today_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogConsultImg_DateChange_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogConsultImg_DateChange_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
@@ -166,6 +168,34 @@ namespace EvviZo
 			this.C1DockingTabPage2.ResumeLayout(false);
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void c1fg_general_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_general_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void C1DockingTab1_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_anicom_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_anicom_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogDiagnosisList_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -368,24 +368,24 @@ namespace EvviZo
 			//
 			this.pnl_discount.Location = new System.Drawing.Point(218, 744);
 			this.pnl_discount.Name = "pnl_discount";
-			this.pnl_discount.Size = new System.Drawing.Size(200, 120);
+			this.pnl_discount.Size = new System.Drawing.Size(372, 124);
 			//
 			// Label57
 			//
-			this.Label57.Location = new System.Drawing.Point(424, 744);
+			this.Label57.Location = new System.Drawing.Point(596, 744);
 			this.Label57.Name = "Label57";
 			this.Label57.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_discount_by_spec
 			//
-			this.tbx_discount_by_spec.Location = new System.Drawing.Point(530, 744);
+			this.tbx_discount_by_spec.Location = new System.Drawing.Point(6, 18);
 			this.tbx_discount_by_spec.Name = "tbx_discount_by_spec";
 			this.tbx_discount_by_spec.Size = new System.Drawing.Size(160, 23);
 			this.tbx_discount_by_spec.TabIndex = 32;
 			//
 			// btn_change_discount_by_spec
 			//
-			this.btn_change_discount_by_spec.Location = new System.Drawing.Point(696, 744);
+			this.btn_change_discount_by_spec.Location = new System.Drawing.Point(702, 744);
 			this.btn_change_discount_by_spec.Name = "btn_change_discount_by_spec";
 			this.btn_change_discount_by_spec.Size = new System.Drawing.Size(88, 28);
 			this.btn_change_discount_by_spec.TabIndex = 33;
@@ -393,26 +393,26 @@ namespace EvviZo
 			//
 			// FlowLayoutPanel1
 			//
-			this.FlowLayoutPanel1.Location = new System.Drawing.Point(12, 870);
+			this.FlowLayoutPanel1.Location = new System.Drawing.Point(12, 874);
 			this.FlowLayoutPanel1.Name = "FlowLayoutPanel1";
 			this.FlowLayoutPanel1.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_diagnosis_anicom_ipet
 			//
-			this.pnl_diagnosis_anicom_ipet.Location = new System.Drawing.Point(218, 870);
+			this.pnl_diagnosis_anicom_ipet.Location = new System.Drawing.Point(218, 874);
 			this.pnl_diagnosis_anicom_ipet.Name = "pnl_diagnosis_anicom_ipet";
 			this.pnl_diagnosis_anicom_ipet.Size = new System.Drawing.Size(200, 120);
 			//
 			// GroupBox13
 			//
-			this.GroupBox13.Location = new System.Drawing.Point(424, 870);
+			this.GroupBox13.Location = new System.Drawing.Point(424, 874);
 			this.GroupBox13.Name = "GroupBox13";
 			this.GroupBox13.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox13.TabStop = false;
 			//
 			// btn_diagnosis
 			//
-			this.btn_diagnosis.Location = new System.Drawing.Point(630, 870);
+			this.btn_diagnosis.Location = new System.Drawing.Point(630, 874);
 			this.btn_diagnosis.Name = "btn_diagnosis";
 			this.btn_diagnosis.Size = new System.Drawing.Size(88, 28);
 			this.btn_diagnosis.TabIndex = 37;
@@ -420,70 +420,70 @@ namespace EvviZo
 			//
 			// tbx_diagnosis2_anicom_ipet
 			//
-			this.tbx_diagnosis2_anicom_ipet.Location = new System.Drawing.Point(12, 996);
+			this.tbx_diagnosis2_anicom_ipet.Location = new System.Drawing.Point(12, 1000);
 			this.tbx_diagnosis2_anicom_ipet.Name = "tbx_diagnosis2_anicom_ipet";
 			this.tbx_diagnosis2_anicom_ipet.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis2_anicom_ipet.TabIndex = 38;
 			//
 			// tbx_diagnosis1_anicom_ipet
 			//
-			this.tbx_diagnosis1_anicom_ipet.Location = new System.Drawing.Point(178, 996);
+			this.tbx_diagnosis1_anicom_ipet.Location = new System.Drawing.Point(178, 1000);
 			this.tbx_diagnosis1_anicom_ipet.Name = "tbx_diagnosis1_anicom_ipet";
 			this.tbx_diagnosis1_anicom_ipet.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis1_anicom_ipet.TabIndex = 39;
 			//
 			// pnl_spec_detail
 			//
-			this.pnl_spec_detail.Location = new System.Drawing.Point(344, 996);
+			this.pnl_spec_detail.Location = new System.Drawing.Point(344, 1000);
 			this.pnl_spec_detail.Name = "pnl_spec_detail";
-			this.pnl_spec_detail.Size = new System.Drawing.Size(200, 120);
+			this.pnl_spec_detail.Size = new System.Drawing.Size(372, 228);
 			//
 			// c1fg_spec_detail
 			//
-			this.c1fg_spec_detail.Location = new System.Drawing.Point(12, 1122);
+			this.c1fg_spec_detail.Location = new System.Drawing.Point(6, 22);
 			this.c1fg_spec_detail.Name = "c1fg_spec_detail";
 			this.c1fg_spec_detail.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_spec_detail.TabIndex = 41;
 			//
 			// Panel5
 			//
-			this.Panel5.Location = new System.Drawing.Point(418, 1122);
+			this.Panel5.Location = new System.Drawing.Point(12, 1234);
 			this.Panel5.Name = "Panel5";
 			this.Panel5.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_detaillist_subtotal
 			//
-			this.lbl_detaillist_subtotal.Location = new System.Drawing.Point(624, 1122);
+			this.lbl_detaillist_subtotal.Location = new System.Drawing.Point(218, 1234);
 			this.lbl_detaillist_subtotal.Name = "lbl_detaillist_subtotal";
 			this.lbl_detaillist_subtotal.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label9
 			//
-			this.Label9.Location = new System.Drawing.Point(12, 1328);
+			this.Label9.Location = new System.Drawing.Point(324, 1234);
 			this.Label9.Name = "Label9";
 			this.Label9.Size = new System.Drawing.Size(100, 20);
 			//
 			// Panel3
 			//
-			this.Panel3.Location = new System.Drawing.Point(118, 1328);
+			this.Panel3.Location = new System.Drawing.Point(430, 1234);
 			this.Panel3.Name = "Panel3";
 			this.Panel3.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_detaillist_count
 			//
-			this.lbl_detaillist_count.Location = new System.Drawing.Point(324, 1328);
+			this.lbl_detaillist_count.Location = new System.Drawing.Point(636, 1234);
 			this.lbl_detaillist_count.Name = "lbl_detaillist_count";
 			this.lbl_detaillist_count.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(430, 1328);
+			this.Label13.Location = new System.Drawing.Point(12, 1360);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_del_select
 			//
-			this.btn_del_select.Location = new System.Drawing.Point(536, 1328);
+			this.btn_del_select.Location = new System.Drawing.Point(118, 1360);
 			this.btn_del_select.Name = "btn_del_select";
 			this.btn_del_select.Size = new System.Drawing.Size(88, 28);
 			this.btn_del_select.TabIndex = 48;
@@ -492,7 +492,7 @@ namespace EvviZo
 			//
 			// btn_del_all
 			//
-			this.btn_del_all.Location = new System.Drawing.Point(630, 1328);
+			this.btn_del_all.Location = new System.Drawing.Point(212, 1360);
 			this.btn_del_all.Name = "btn_del_all";
 			this.btn_del_all.Size = new System.Drawing.Size(88, 28);
 			this.btn_del_all.TabIndex = 49;
@@ -501,7 +501,7 @@ namespace EvviZo
 			//
 			// btn_do_last_diag_anicom_ipet
 			//
-			this.btn_do_last_diag_anicom_ipet.Location = new System.Drawing.Point(12, 1454);
+			this.btn_do_last_diag_anicom_ipet.Location = new System.Drawing.Point(306, 1360);
 			this.btn_do_last_diag_anicom_ipet.Name = "btn_do_last_diag_anicom_ipet";
 			this.btn_do_last_diag_anicom_ipet.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_last_diag_anicom_ipet.TabIndex = 50;
@@ -509,154 +509,154 @@ namespace EvviZo
 			//
 			// Label1
 			//
-			this.Label1.Location = new System.Drawing.Point(106, 1454);
+			this.Label1.Location = new System.Drawing.Point(400, 1360);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label2
 			//
-			this.Label2.Location = new System.Drawing.Point(212, 1454);
+			this.Label2.Location = new System.Drawing.Point(506, 1360);
 			this.Label2.Name = "Label2";
 			this.Label2.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label3
 			//
-			this.Label3.Location = new System.Drawing.Point(318, 1454);
+			this.Label3.Location = new System.Drawing.Point(612, 1360);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_ins
 			//
-			this.gbx_ins.Location = new System.Drawing.Point(424, 1454);
+			this.gbx_ins.Location = new System.Drawing.Point(12, 1394);
 			this.gbx_ins.Name = "gbx_ins";
-			this.gbx_ins.Size = new System.Drawing.Size(200, 120);
+			this.gbx_ins.Size = new System.Drawing.Size(372, 68);
 			this.gbx_ins.TabStop = false;
 			//
 			// lbl_ins_msg
 			//
-			this.lbl_ins_msg.Location = new System.Drawing.Point(630, 1454);
+			this.lbl_ins_msg.Location = new System.Drawing.Point(6, 18);
 			this.lbl_ins_msg.Name = "lbl_ins_msg";
 			this.lbl_ins_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label8
 			//
-			this.Label8.Location = new System.Drawing.Point(12, 1580);
+			this.Label8.Location = new System.Drawing.Point(390, 1394);
 			this.Label8.Name = "Label8";
 			this.Label8.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label5
 			//
-			this.Label5.Location = new System.Drawing.Point(118, 1580);
+			this.Label5.Location = new System.Drawing.Point(496, 1394);
 			this.Label5.Name = "Label5";
 			this.Label5.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(224, 1580);
+			this.Label4.Location = new System.Drawing.Point(602, 1394);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ins_limitdate
 			//
-			this.lbl_ins_limitdate.Location = new System.Drawing.Point(330, 1580);
+			this.lbl_ins_limitdate.Location = new System.Drawing.Point(110, 18);
 			this.lbl_ins_limitdate.Name = "lbl_ins_limitdate";
 			this.lbl_ins_limitdate.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ins_no
 			//
-			this.lbl_ins_no.Location = new System.Drawing.Point(436, 1580);
+			this.lbl_ins_no.Location = new System.Drawing.Point(214, 18);
 			this.lbl_ins_no.Name = "lbl_ins_no";
 			this.lbl_ins_no.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ins_corpname
 			//
-			this.lbl_ins_corpname.Location = new System.Drawing.Point(542, 1580);
+			this.lbl_ins_corpname.Location = new System.Drawing.Point(6, 42);
 			this.lbl_ins_corpname.Name = "lbl_ins_corpname";
 			this.lbl_ins_corpname.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(648, 1580);
+			this.Label15.Location = new System.Drawing.Point(12, 1468);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_pet_name
 			//
-			this.lbl_pet_name.Location = new System.Drawing.Point(12, 1606);
+			this.lbl_pet_name.Location = new System.Drawing.Point(118, 1468);
 			this.lbl_pet_name.Name = "lbl_pet_name";
 			this.lbl_pet_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vet_name
 			//
-			this.lbl_vet_name.Location = new System.Drawing.Point(118, 1606);
+			this.lbl_vet_name.Location = new System.Drawing.Point(224, 1468);
 			this.lbl_vet_name.Name = "lbl_vet_name";
 			this.lbl_vet_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_consult_date
 			//
-			this.lbl_consult_date.Location = new System.Drawing.Point(224, 1606);
+			this.lbl_consult_date.Location = new System.Drawing.Point(330, 1468);
 			this.lbl_consult_date.Name = "lbl_consult_date";
 			this.lbl_consult_date.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label16
 			//
-			this.Label16.Location = new System.Drawing.Point(330, 1606);
+			this.Label16.Location = new System.Drawing.Point(436, 1468);
 			this.Label16.Name = "Label16";
 			this.Label16.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label17
 			//
-			this.Label17.Location = new System.Drawing.Point(436, 1606);
+			this.Label17.Location = new System.Drawing.Point(542, 1468);
 			this.Label17.Name = "Label17";
 			this.Label17.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label19
 			//
-			this.Label19.Location = new System.Drawing.Point(542, 1606);
+			this.Label19.Location = new System.Drawing.Point(648, 1468);
 			this.Label19.Name = "Label19";
 			this.Label19.Size = new System.Drawing.Size(100, 20);
 			//
 			// pbx_discount_by_pet
 			//
-			this.pbx_discount_by_pet.Location = new System.Drawing.Point(648, 1606);
+			this.pbx_discount_by_pet.Location = new System.Drawing.Point(170, 18);
 			this.pbx_discount_by_pet.Name = "pbx_discount_by_pet";
 			this.pbx_discount_by_pet.Size = new System.Drawing.Size(100, 100);
 			this.pbx_discount_by_pet.TabStop = false;
 			//
 			// Label20
 			//
-			this.Label20.Location = new System.Drawing.Point(12, 1712);
+			this.Label20.Location = new System.Drawing.Point(12, 1494);
 			this.Label20.Name = "Label20";
 			this.Label20.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label21
 			//
-			this.Label21.Location = new System.Drawing.Point(118, 1712);
+			this.Label21.Location = new System.Drawing.Point(118, 1494);
 			this.Label21.Name = "Label21";
 			this.Label21.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_karte_no
 			//
-			this.lbl_karte_no.Location = new System.Drawing.Point(224, 1712);
+			this.lbl_karte_no.Location = new System.Drawing.Point(224, 1494);
 			this.lbl_karte_no.Name = "lbl_karte_no";
 			this.lbl_karte_no.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_diagnosis_pf
 			//
-			this.pnl_diagnosis_pf.Location = new System.Drawing.Point(330, 1712);
+			this.pnl_diagnosis_pf.Location = new System.Drawing.Point(330, 1494);
 			this.pnl_diagnosis_pf.Name = "pnl_diagnosis_pf";
 			this.pnl_diagnosis_pf.Size = new System.Drawing.Size(200, 120);
 			//
 			// GroupBox4
 			//
-			this.GroupBox4.Location = new System.Drawing.Point(536, 1712);
+			this.GroupBox4.Location = new System.Drawing.Point(536, 1494);
 			this.GroupBox4.Name = "GroupBox4";
 			this.GroupBox4.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox4.TabStop = false;
 			//
 			// btn_do_last_diag2_pf
 			//
-			this.btn_do_last_diag2_pf.Location = new System.Drawing.Point(12, 1838);
+			this.btn_do_last_diag2_pf.Location = new System.Drawing.Point(12, 1620);
 			this.btn_do_last_diag2_pf.Name = "btn_do_last_diag2_pf";
 			this.btn_do_last_diag2_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_last_diag2_pf.TabIndex = 75;
@@ -664,14 +664,14 @@ namespace EvviZo
 			//
 			// tbx_diagnosis2_pf
 			//
-			this.tbx_diagnosis2_pf.Location = new System.Drawing.Point(106, 1838);
+			this.tbx_diagnosis2_pf.Location = new System.Drawing.Point(106, 1620);
 			this.tbx_diagnosis2_pf.Name = "tbx_diagnosis2_pf";
 			this.tbx_diagnosis2_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis2_pf.TabIndex = 76;
 			//
 			// btn_set_today2
 			//
-			this.btn_set_today2.Location = new System.Drawing.Point(272, 1838);
+			this.btn_set_today2.Location = new System.Drawing.Point(272, 1620);
 			this.btn_set_today2.Name = "btn_set_today2";
 			this.btn_set_today2.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_today2.TabIndex = 77;
@@ -680,7 +680,7 @@ namespace EvviZo
 			//
 			// btn_set_yesterday2
 			//
-			this.btn_set_yesterday2.Location = new System.Drawing.Point(366, 1838);
+			this.btn_set_yesterday2.Location = new System.Drawing.Point(366, 1620);
 			this.btn_set_yesterday2.Name = "btn_set_yesterday2";
 			this.btn_set_yesterday2.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_yesterday2.TabIndex = 78;
@@ -689,7 +689,7 @@ namespace EvviZo
 			//
 			// btn_diagnosis2_pf
 			//
-			this.btn_diagnosis2_pf.Location = new System.Drawing.Point(460, 1838);
+			this.btn_diagnosis2_pf.Location = new System.Drawing.Point(460, 1620);
 			this.btn_diagnosis2_pf.Name = "btn_diagnosis2_pf";
 			this.btn_diagnosis2_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_diagnosis2_pf.TabIndex = 79;
@@ -697,7 +697,7 @@ namespace EvviZo
 			//
 			// btn_onsetdate2_calender
 			//
-			this.btn_onsetdate2_calender.Location = new System.Drawing.Point(554, 1838);
+			this.btn_onsetdate2_calender.Location = new System.Drawing.Point(554, 1620);
 			this.btn_onsetdate2_calender.Name = "btn_onsetdate2_calender";
 			this.btn_onsetdate2_calender.Size = new System.Drawing.Size(88, 28);
 			this.btn_onsetdate2_calender.TabIndex = 80;
@@ -705,33 +705,33 @@ namespace EvviZo
 			//
 			// Label10
 			//
-			this.Label10.Location = new System.Drawing.Point(648, 1838);
+			this.Label10.Location = new System.Drawing.Point(648, 1620);
 			this.Label10.Name = "Label10";
 			this.Label10.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label12
 			//
-			this.Label12.Location = new System.Drawing.Point(12, 1872);
+			this.Label12.Location = new System.Drawing.Point(12, 1654);
 			this.Label12.Name = "Label12";
 			this.Label12.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_onsetdate2_pf
 			//
-			this.tbx_onsetdate2_pf.Location = new System.Drawing.Point(118, 1872);
+			this.tbx_onsetdate2_pf.Location = new System.Drawing.Point(118, 1654);
 			this.tbx_onsetdate2_pf.Name = "tbx_onsetdate2_pf";
 			this.tbx_onsetdate2_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_onsetdate2_pf.TabIndex = 83;
 			//
 			// GroupBox3
 			//
-			this.GroupBox3.Location = new System.Drawing.Point(284, 1872);
+			this.GroupBox3.Location = new System.Drawing.Point(284, 1654);
 			this.GroupBox3.Name = "GroupBox3";
 			this.GroupBox3.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox3.TabStop = false;
 			//
 			// btn_do_last_diag1_pf
 			//
-			this.btn_do_last_diag1_pf.Location = new System.Drawing.Point(490, 1872);
+			this.btn_do_last_diag1_pf.Location = new System.Drawing.Point(490, 1654);
 			this.btn_do_last_diag1_pf.Name = "btn_do_last_diag1_pf";
 			this.btn_do_last_diag1_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_last_diag1_pf.TabIndex = 85;
@@ -739,14 +739,14 @@ namespace EvviZo
 			//
 			// tbx_diagnosis1_pf
 			//
-			this.tbx_diagnosis1_pf.Location = new System.Drawing.Point(584, 1872);
+			this.tbx_diagnosis1_pf.Location = new System.Drawing.Point(584, 1654);
 			this.tbx_diagnosis1_pf.Name = "tbx_diagnosis1_pf";
 			this.tbx_diagnosis1_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis1_pf.TabIndex = 86;
 			//
 			// btn_set_today1
 			//
-			this.btn_set_today1.Location = new System.Drawing.Point(12, 1998);
+			this.btn_set_today1.Location = new System.Drawing.Point(12, 1780);
 			this.btn_set_today1.Name = "btn_set_today1";
 			this.btn_set_today1.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_today1.TabIndex = 87;
@@ -755,7 +755,7 @@ namespace EvviZo
 			//
 			// btn_set_yesterday1
 			//
-			this.btn_set_yesterday1.Location = new System.Drawing.Point(106, 1998);
+			this.btn_set_yesterday1.Location = new System.Drawing.Point(106, 1780);
 			this.btn_set_yesterday1.Name = "btn_set_yesterday1";
 			this.btn_set_yesterday1.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_yesterday1.TabIndex = 88;
@@ -764,7 +764,7 @@ namespace EvviZo
 			//
 			// btn_diagnosis1_pf
 			//
-			this.btn_diagnosis1_pf.Location = new System.Drawing.Point(200, 1998);
+			this.btn_diagnosis1_pf.Location = new System.Drawing.Point(200, 1780);
 			this.btn_diagnosis1_pf.Name = "btn_diagnosis1_pf";
 			this.btn_diagnosis1_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_diagnosis1_pf.TabIndex = 89;
@@ -772,7 +772,7 @@ namespace EvviZo
 			//
 			// btn_onsetdate1_calender
 			//
-			this.btn_onsetdate1_calender.Location = new System.Drawing.Point(294, 1998);
+			this.btn_onsetdate1_calender.Location = new System.Drawing.Point(294, 1780);
 			this.btn_onsetdate1_calender.Name = "btn_onsetdate1_calender";
 			this.btn_onsetdate1_calender.Size = new System.Drawing.Size(88, 28);
 			this.btn_onsetdate1_calender.TabIndex = 90;
@@ -780,38 +780,38 @@ namespace EvviZo
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(388, 1998);
+			this.Label14.Location = new System.Drawing.Point(388, 1780);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label22
 			//
-			this.Label22.Location = new System.Drawing.Point(494, 1998);
+			this.Label22.Location = new System.Drawing.Point(494, 1780);
 			this.Label22.Name = "Label22";
 			this.Label22.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_onsetdate1_pf
 			//
-			this.tbx_onsetdate1_pf.Location = new System.Drawing.Point(600, 1998);
+			this.tbx_onsetdate1_pf.Location = new System.Drawing.Point(600, 1780);
 			this.tbx_onsetdate1_pf.Name = "tbx_onsetdate1_pf";
 			this.tbx_onsetdate1_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_onsetdate1_pf.TabIndex = 93;
 			//
 			// pnl_DEBUG_ins
 			//
-			this.pnl_DEBUG_ins.Location = new System.Drawing.Point(12, 2032);
+			this.pnl_DEBUG_ins.Location = new System.Drawing.Point(12, 1814);
 			this.pnl_DEBUG_ins.Name = "pnl_DEBUG_ins";
-			this.pnl_DEBUG_ins.Size = new System.Drawing.Size(200, 120);
+			this.pnl_DEBUG_ins.Size = new System.Drawing.Size(372, 52);
 			//
 			// Label6
 			//
-			this.Label6.Location = new System.Drawing.Point(218, 2032);
+			this.Label6.Location = new System.Drawing.Point(390, 1814);
 			this.Label6.Name = "Label6";
 			this.Label6.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_DEBUG_ins_calc
 			//
-			this.btn_DEBUG_ins_calc.Location = new System.Drawing.Point(324, 2032);
+			this.btn_DEBUG_ins_calc.Location = new System.Drawing.Point(6, 18);
 			this.btn_DEBUG_ins_calc.Name = "btn_DEBUG_ins_calc";
 			this.btn_DEBUG_ins_calc.Size = new System.Drawing.Size(88, 28);
 			this.btn_DEBUG_ins_calc.TabIndex = 96;
@@ -819,13 +819,13 @@ namespace EvviZo
 			//
 			// lbl_DEBUG_inspayment
 			//
-			this.lbl_DEBUG_inspayment.Location = new System.Drawing.Point(418, 2032);
+			this.lbl_DEBUG_inspayment.Location = new System.Drawing.Point(496, 1814);
 			this.lbl_DEBUG_inspayment.Name = "lbl_DEBUG_inspayment";
 			this.lbl_DEBUG_inspayment.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbx_p2_ins_op
 			//
-			this.cbx_p2_ins_op.Location = new System.Drawing.Point(524, 2032);
+			this.cbx_p2_ins_op.Location = new System.Drawing.Point(602, 1814);
 			this.cbx_p2_ins_op.Name = "cbx_p2_ins_op";
 			this.cbx_p2_ins_op.Size = new System.Drawing.Size(120, 20);
 			this.cbx_p2_ins_op.TabIndex = 98;
@@ -833,26 +833,26 @@ namespace EvviZo
 			//
 			// pnl_p2_ins_setting_inpatient_count
 			//
-			this.pnl_p2_ins_setting_inpatient_count.Location = new System.Drawing.Point(12, 2158);
+			this.pnl_p2_ins_setting_inpatient_count.Location = new System.Drawing.Point(12, 1872);
 			this.pnl_p2_ins_setting_inpatient_count.Name = "pnl_p2_ins_setting_inpatient_count";
 			this.pnl_p2_ins_setting_inpatient_count.Size = new System.Drawing.Size(200, 120);
 			//
 			// updown_p2_ins_inpatient_count
 			//
-			this.updown_p2_ins_inpatient_count.Location = new System.Drawing.Point(218, 2158);
+			this.updown_p2_ins_inpatient_count.Location = new System.Drawing.Point(218, 1872);
 			this.updown_p2_ins_inpatient_count.Name = "updown_p2_ins_inpatient_count";
 			this.updown_p2_ins_inpatient_count.Size = new System.Drawing.Size(80, 23);
 			this.updown_p2_ins_inpatient_count.TabIndex = 100;
 			//
 			// Label23
 			//
-			this.Label23.Location = new System.Drawing.Point(304, 2158);
+			this.Label23.Location = new System.Drawing.Point(304, 1872);
 			this.Label23.Name = "Label23";
 			this.Label23.Size = new System.Drawing.Size(100, 20);
 			//
 			// rbtn_p2_ins_outpatient
 			//
-			this.rbtn_p2_ins_outpatient.Location = new System.Drawing.Point(410, 2158);
+			this.rbtn_p2_ins_outpatient.Location = new System.Drawing.Point(410, 1872);
 			this.rbtn_p2_ins_outpatient.Name = "rbtn_p2_ins_outpatient";
 			this.rbtn_p2_ins_outpatient.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_p2_ins_outpatient.TabIndex = 102;
@@ -860,7 +860,7 @@ namespace EvviZo
 			//
 			// rbtn_p2_ins_inpatient
 			//
-			this.rbtn_p2_ins_inpatient.Location = new System.Drawing.Point(536, 2158);
+			this.rbtn_p2_ins_inpatient.Location = new System.Drawing.Point(536, 1872);
 			this.rbtn_p2_ins_inpatient.Name = "rbtn_p2_ins_inpatient";
 			this.rbtn_p2_ins_inpatient.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_p2_ins_inpatient.TabIndex = 103;
@@ -868,7 +868,7 @@ namespace EvviZo
 			//
 			// btn_copy_spec_detail
 			//
-			this.btn_copy_spec_detail.Location = new System.Drawing.Point(662, 2158);
+			this.btn_copy_spec_detail.Location = new System.Drawing.Point(662, 1872);
 			this.btn_copy_spec_detail.Name = "btn_copy_spec_detail";
 			this.btn_copy_spec_detail.Size = new System.Drawing.Size(88, 28);
 			this.btn_copy_spec_detail.TabIndex = 104;
@@ -877,17 +877,25 @@ namespace EvviZo
 			//
 			// btn_sort_spec_detail
 			//
-			this.btn_sort_spec_detail.Location = new System.Drawing.Point(12, 2284);
+			this.btn_sort_spec_detail.Location = new System.Drawing.Point(12, 1998);
 			this.btn_sort_spec_detail.Name = "btn_sort_spec_detail";
 			this.btn_sort_spec_detail.Size = new System.Drawing.Size(88, 28);
 			this.btn_sort_spec_detail.TabIndex = 105;
 			this.btn_sort_spec_detail.UseVisualStyleBackColor = true;
+			this.pnl_discount.Controls.Add(this.tbx_discount_by_spec);
+			this.pnl_spec_detail.Controls.Add(this.c1fg_spec_detail);
+			this.gbx_ins.Controls.Add(this.lbl_ins_msg);
+			this.gbx_ins.Controls.Add(this.lbl_ins_limitdate);
+			this.gbx_ins.Controls.Add(this.lbl_ins_no);
+			this.gbx_ins.Controls.Add(this.lbl_ins_corpname);
+			this.pnl_discount.Controls.Add(this.pbx_discount_by_pet);
+			this.pnl_DEBUG_ins.Controls.Add(this.btn_DEBUG_ins_calc);
 			//
 			// DialogEkarteAccont
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 2324);
+			this.ClientSize = new System.Drawing.Size(820, 2038);
 			this.Controls.Add(this.btn_sort_spec_detail);
 			this.Controls.Add(this.btn_copy_spec_detail);
 			this.Controls.Add(this.rbtn_p2_ins_inpatient);
@@ -897,7 +905,6 @@ namespace EvviZo
 			this.Controls.Add(this.pnl_p2_ins_setting_inpatient_count);
 			this.Controls.Add(this.cbx_p2_ins_op);
 			this.Controls.Add(this.lbl_DEBUG_inspayment);
-			this.Controls.Add(this.btn_DEBUG_ins_calc);
 			this.Controls.Add(this.Label6);
 			this.Controls.Add(this.pnl_DEBUG_ins);
 			this.Controls.Add(this.tbx_onsetdate1_pf);
@@ -924,7 +931,6 @@ namespace EvviZo
 			this.Controls.Add(this.lbl_karte_no);
 			this.Controls.Add(this.Label21);
 			this.Controls.Add(this.Label20);
-			this.Controls.Add(this.pbx_discount_by_pet);
 			this.Controls.Add(this.Label19);
 			this.Controls.Add(this.Label17);
 			this.Controls.Add(this.Label16);
@@ -932,13 +938,9 @@ namespace EvviZo
 			this.Controls.Add(this.lbl_vet_name);
 			this.Controls.Add(this.lbl_pet_name);
 			this.Controls.Add(this.Label15);
-			this.Controls.Add(this.lbl_ins_corpname);
-			this.Controls.Add(this.lbl_ins_no);
-			this.Controls.Add(this.lbl_ins_limitdate);
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.Label5);
 			this.Controls.Add(this.Label8);
-			this.Controls.Add(this.lbl_ins_msg);
 			this.Controls.Add(this.gbx_ins);
 			this.Controls.Add(this.Label3);
 			this.Controls.Add(this.Label2);
@@ -952,7 +954,6 @@ namespace EvviZo
 			this.Controls.Add(this.Label9);
 			this.Controls.Add(this.lbl_detaillist_subtotal);
 			this.Controls.Add(this.Panel5);
-			this.Controls.Add(this.c1fg_spec_detail);
 			this.Controls.Add(this.pnl_spec_detail);
 			this.Controls.Add(this.tbx_diagnosis1_anicom_ipet);
 			this.Controls.Add(this.tbx_diagnosis2_anicom_ipet);
@@ -961,7 +962,6 @@ namespace EvviZo
 			this.Controls.Add(this.pnl_diagnosis_anicom_ipet);
 			this.Controls.Add(this.FlowLayoutPanel1);
 			this.Controls.Add(this.btn_change_discount_by_spec);
-			this.Controls.Add(this.tbx_discount_by_spec);
 			this.Controls.Add(this.Label57);
 			this.Controls.Add(this.pnl_discount);
 			this.Controls.Add(this.Panel4);
@@ -1019,6 +1019,190 @@ namespace EvviZo
 			this.pnl_DEBUG_ins.ResumeLayout(false);
 			this.pnl_p2_ins_setting_inpatient_count.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void tbx_search_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_search_KeyDown(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void tbx_search_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_do_last_diag2_pf_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_today2_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_yesterday2_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_diagnosis2_pf_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_onsetdate2_calender_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_do_last_diag1_pf_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_today1_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_yesterday1_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_diagnosis1_pf_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_onsetdate1_calender_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_copy_spec_detail_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void frm_item_FormClosed(object sender, FormClosedEventArgs e)
+		{
+		}
+
+		private void btn_paste_spec_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_do_lastspec_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_setspec_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_contents_MouseDoubleClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void c1fg_contents_KeyDown(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void c1fg_contents_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		{
+		}
+
+		private void c1fg_contents_MouseEnterCell(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+		}
+
+		private void rbtn_disp_both_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_disp_supplement_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_disp_normal_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_specset_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_discount_by_spec_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void tbx_discount_by_spec_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_discount_by_spec_MouseDown(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_discount_by_spec_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_discount_by_spec_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_change_discount_by_spec_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_diagnosis_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_diagnosis2_anicom_ipet_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_diagnosis2_anicom_ipet_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_diagnosis2_anicom_ipet_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_diagnosis1_anicom_ipet_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_diagnosis1_anicom_ipet_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_diagnosis1_anicom_ipet_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_spec_detail_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_spec_detail_AfterEdit(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+		}
+
+		private void c1fg_spec_detail_KeyDownEdit(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
+		{
+		}
+
+		private void c1fg_spec_detail_MouseDown(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void btn_del_select_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_del_all_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_do_last_diag_anicom_ipet_Click(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using System.Data;
@@ -128,6 +129,18 @@ namespace EvviZo
 			this.Name = "DialogEkarteBasicInfo";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteBasicInfo_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

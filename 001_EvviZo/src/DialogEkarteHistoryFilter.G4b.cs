@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using System.Data;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -157,6 +159,10 @@ namespace EvviZo
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogEkarteHistoryFilter";
 			this.ResumeLayout(false);
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -108,6 +109,22 @@ namespace EvviZo
 			this.Name = "DialogEkarteInquiry";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_template_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteInquiry_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

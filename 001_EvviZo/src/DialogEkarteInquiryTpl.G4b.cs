@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.ComponentModel;
@@ -102,6 +105,18 @@ namespace EvviZo
 			this.Panel1.ResumeLayout(false);
 			this.Panel2.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void c1fg_title_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_title_SelChange(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteInquiryTpl_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.ComponentModel;
@@ -105,6 +108,14 @@ namespace EvviZo
 			this.Panel2.ResumeLayout(false);
 			this.GroupBox1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteLastDo_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

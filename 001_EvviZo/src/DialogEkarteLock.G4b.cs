@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
@@ -165,6 +168,22 @@ namespace EvviZo
 			this.pnl_opened.ResumeLayout(false);
 			this.gbx_deposit.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void lbl_open_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_close_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteLock_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteLock_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

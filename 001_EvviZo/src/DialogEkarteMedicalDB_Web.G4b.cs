@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
@@ -56,6 +59,10 @@ namespace EvviZo
 			this.Name = "DialogEkarteMedicalDB_Web";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void DialogEkarteMedicalDB_Web_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

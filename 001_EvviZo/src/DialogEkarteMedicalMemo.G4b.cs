@@ -1,3 +1,5 @@
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using System.Runtime.CompilerServices;
@@ -758,6 +760,94 @@ namespace EvviZo
 			this.Panel1.ResumeLayout(false);
 			this.pnl_ps_set.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void cbbx_medical_type_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_SelChange(object sender, EventArgs e)
+		{
+		}
+
+		private void horse_list_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1flexGrid_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void c1flexGrid_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set3_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set2_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set1_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_last_do_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_medicine_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_medicine_amount1_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void medine_Amount1_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_amount2_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void rbtn_unit_user_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_unit_user_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_medicine_detail_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_medicine_all_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_search_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteMemo_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -249,5 +249,87 @@ namespace EvviZo
 			this.Name = "DialogEkarteMedicalRecord";
 			this.ResumeLayout(false);
 		}
+
+		private void btn_add_selectday_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_consult_today_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_consulthistory_add_select_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_consult_del_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void c1tbx_time_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void c1tbx_time_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_now_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_cate_mid_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_select_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void Form_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_cancel_Click(object sender, EventArgs e)
+		{
+			DialogResult = DialogResult.Cancel;
+			Close();
+		}
+
+		private void c1fg_medical_record_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medical_record_BeforeDoubleClick(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
+		{
+		}
+
+		private void c1fg_medical_record_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		{
+		}
+
+		private void c1fg_medical_record_SelChange(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_term_list_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_term_list_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_term_list_Leave(object sender, EventArgs e)
+		{
+		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic;
 using System;
 using System.Diagnostics;
@@ -70,7 +73,7 @@ namespace EvviZo
 			//
 			// cbx_cure
 			//
-			this.cbx_cure.Location = new System.Drawing.Point(12, 138);
+			this.cbx_cure.Location = new System.Drawing.Point(6, 18);
 			this.cbx_cure.Name = "cbx_cure";
 			this.cbx_cure.Size = new System.Drawing.Size(120, 20);
 			this.cbx_cure.TabIndex = 6;
@@ -78,41 +81,41 @@ namespace EvviZo
 			//
 			// tbx_cure_date
 			//
-			this.tbx_cure_date.Location = new System.Drawing.Point(138, 138);
+			this.tbx_cure_date.Location = new System.Drawing.Point(130, 18);
 			this.tbx_cure_date.Name = "tbx_cure_date";
 			this.tbx_cure_date.Size = new System.Drawing.Size(160, 23);
 			this.tbx_cure_date.TabIndex = 7;
 			//
 			// tbx_problem_text
 			//
-			this.tbx_problem_text.Location = new System.Drawing.Point(304, 138);
+			this.tbx_problem_text.Location = new System.Drawing.Point(12, 138);
 			this.tbx_problem_text.Name = "tbx_problem_text";
 			this.tbx_problem_text.Size = new System.Drawing.Size(160, 23);
 			this.tbx_problem_text.TabIndex = 8;
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(470, 138);
+			this.Label4.Location = new System.Drawing.Point(178, 138);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_cure
 			//
-			this.gbx_cure.Location = new System.Drawing.Point(576, 138);
+			this.gbx_cure.Location = new System.Drawing.Point(284, 138);
 			this.gbx_cure.Name = "gbx_cure";
-			this.gbx_cure.Size = new System.Drawing.Size(200, 120);
+			this.gbx_cure.Size = new System.Drawing.Size(372, 47);
 			this.gbx_cure.TabStop = false;
+			this.gbx_cure.Controls.Add(this.cbx_cure);
+			this.gbx_cure.Controls.Add(this.tbx_cure_date);
 			//
 			// DialogEkarteProblemAdd
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 270);
+			this.ClientSize = new System.Drawing.Size(820, 197);
 			this.Controls.Add(this.gbx_cure);
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.tbx_problem_text);
-			this.Controls.Add(this.tbx_cure_date);
-			this.Controls.Add(this.cbx_cure);
 			this.Controls.Add(this.Label3);
 			this.Controls.Add(this.lbl_problem_date);
 			this.Controls.Add(this.Label1);
@@ -127,6 +130,10 @@ namespace EvviZo
 			this.Panel1.ResumeLayout(false);
 			this.gbx_cure.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void DialogEkarteProblemAdd_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -95,6 +97,18 @@ namespace EvviZo
 			this.Name = "DialogEkartePsCaution";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkartePsCaution_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -115,6 +117,26 @@ namespace EvviZo
 			this.Panel1.ResumeLayout(false);
 			this.GroupBox1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void cbx_ps_set2_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_ps_set3_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_ps_set1_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkartePsSetDel_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -91,6 +94,14 @@ namespace EvviZo
 			this.Name = "DialogEkartePvnt_CeritPrint";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_yes_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkartePvnt_CeritPrint_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic;
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -1242,6 +1245,158 @@ namespace EvviZo
 			this.pnl_admin_method.ResumeLayout(false);
 			this.pnl_ps_set.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void FY(object sender, EventArgs e)
+		{
+		}
+
+		private void A(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void gK(object sender, EventArgs e)
+		{
+		}
+
+		private void j(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void gq(object sender, EventArgs e)
+		{
+		}
+
+		private void gz(object sender, EventArgs e)
+		{
+		}
+
+		private void gr(object sender, EventArgs e)
+		{
+		}
+
+		private void gH(object sender, EventArgs e)
+		{
+		}
+
+		private void xZ(object sender, EventArgs e)
+		{
+		}
+
+		private void gv(object sender, EventArgs e)
+		{
+		}
+
+		private void gW(object sender, EventArgs e)
+		{
+		}
+
+		private void FI(object sender, EventArgs e)
+		{
+		}
+
+		private void FZ(object sender, EventArgs e)
+		{
+		}
+
+		private void Fp(object sender, EventArgs e)
+		{
+		}
+
+		private void gE(object sender, EventArgs e)
+		{
+		}
+
+		private void gt(object sender, EventArgs e)
+		{
+		}
+
+		private void gM(object sender, EventArgs e)
+		{
+		}
+
+		private void g1(object sender, EventArgs e)
+		{
+		}
+
+		private void gy(object sender, EventArgs e)
+		{
+		}
+
+		private void F4(object sender, EventArgs e)
+		{
+		}
+
+		private void Fu(object sender, EventArgs e)
+		{
+		}
+
+		private void Fl(object sender, EventArgs e)
+		{
+		}
+
+		private void Fi(object sender, EventArgs e)
+		{
+		}
+
+		private void Fm(object sender, EventArgs e)
+		{
+		}
+
+		private void __n5feceb66ffc86f38d952786c(object sender, EventArgs e)
+		{
+		}
+
+		private void V(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void D(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void __ne7f6c011776e8db7cd330b54(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void R(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void T(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void __n4e07408562bedb8b60ce05c1(object sender, EventArgs e)
+		{
+		}
+
+		private void F5(object sender, EventArgs e)
+		{
+		}
+
+		private void FU(object sender, EventArgs e)
+		{
+		}
+
+		private void Fo(object sender, EventArgs e)
+		{
+		}
+
+		private void Fn(object sender, EventArgs e)
+		{
+		}
+
+		private void FC(object sender, EventArgs e)
+		{
+		}
+
+		private void Ff(object sender, EventArgs e)
+		{
+		}
+
+		private void Fk(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -182,7 +182,7 @@ namespace EvviZo
 			//
 			// btn_p1_user_img_add
 			//
-			this.btn_p1_user_img_add.Location = new System.Drawing.Point(406, 12);
+			this.btn_p1_user_img_add.Location = new System.Drawing.Point(6, 18);
 			this.btn_p1_user_img_add.Name = "btn_p1_user_img_add";
 			this.btn_p1_user_img_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_user_img_add.TabIndex = 3;
@@ -190,25 +190,25 @@ namespace EvviZo
 			//
 			// lbl_p1_thumbnail_title
 			//
-			this.lbl_p1_thumbnail_title.Location = new System.Drawing.Point(500, 12);
+			this.lbl_p1_thumbnail_title.Location = new System.Drawing.Point(6, 18);
 			this.lbl_p1_thumbnail_title.Name = "lbl_p1_thumbnail_title";
 			this.lbl_p1_thumbnail_title.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_p1_thumbnail
 			//
-			this.pnl_p1_thumbnail.Location = new System.Drawing.Point(12, 138);
+			this.pnl_p1_thumbnail.Location = new System.Drawing.Point(406, 12);
 			this.pnl_p1_thumbnail.Name = "pnl_p1_thumbnail";
-			this.pnl_p1_thumbnail.Size = new System.Drawing.Size(200, 120);
+			this.pnl_p1_thumbnail.Size = new System.Drawing.Size(372, 44);
 			//
 			// Label1
 			//
-			this.Label1.Location = new System.Drawing.Point(218, 138);
+			this.Label1.Location = new System.Drawing.Point(12, 138);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_p1_category_all
 			//
-			this.btn_p1_category_all.Location = new System.Drawing.Point(324, 138);
+			this.btn_p1_category_all.Location = new System.Drawing.Point(118, 138);
 			this.btn_p1_category_all.Name = "btn_p1_category_all";
 			this.btn_p1_category_all.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_category_all.TabIndex = 7;
@@ -216,7 +216,7 @@ namespace EvviZo
 			//
 			// btn_p1_category_dog
 			//
-			this.btn_p1_category_dog.Location = new System.Drawing.Point(418, 138);
+			this.btn_p1_category_dog.Location = new System.Drawing.Point(212, 138);
 			this.btn_p1_category_dog.Name = "btn_p1_category_dog";
 			this.btn_p1_category_dog.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_category_dog.TabIndex = 8;
@@ -224,7 +224,7 @@ namespace EvviZo
 			//
 			// btn_p1_category_cat
 			//
-			this.btn_p1_category_cat.Location = new System.Drawing.Point(512, 138);
+			this.btn_p1_category_cat.Location = new System.Drawing.Point(306, 138);
 			this.btn_p1_category_cat.Name = "btn_p1_category_cat";
 			this.btn_p1_category_cat.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_category_cat.TabIndex = 9;
@@ -232,7 +232,7 @@ namespace EvviZo
 			//
 			// btn_p1_category_eyetooth
 			//
-			this.btn_p1_category_eyetooth.Location = new System.Drawing.Point(606, 138);
+			this.btn_p1_category_eyetooth.Location = new System.Drawing.Point(400, 138);
 			this.btn_p1_category_eyetooth.Name = "btn_p1_category_eyetooth";
 			this.btn_p1_category_eyetooth.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_category_eyetooth.TabIndex = 10;
@@ -240,7 +240,7 @@ namespace EvviZo
 			//
 			// btn_p1_category_other
 			//
-			this.btn_p1_category_other.Location = new System.Drawing.Point(700, 138);
+			this.btn_p1_category_other.Location = new System.Drawing.Point(494, 138);
 			this.btn_p1_category_other.Name = "btn_p1_category_other";
 			this.btn_p1_category_other.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_category_other.TabIndex = 11;
@@ -248,7 +248,7 @@ namespace EvviZo
 			//
 			// btn_p1_category_user
 			//
-			this.btn_p1_category_user.Location = new System.Drawing.Point(12, 264);
+			this.btn_p1_category_user.Location = new System.Drawing.Point(588, 138);
 			this.btn_p1_category_user.Name = "btn_p1_category_user";
 			this.btn_p1_category_user.Size = new System.Drawing.Size(88, 28);
 			this.btn_p1_category_user.TabIndex = 12;
@@ -256,19 +256,19 @@ namespace EvviZo
 			//
 			// Panel1
 			//
-			this.Panel1.Location = new System.Drawing.Point(106, 264);
+			this.Panel1.Location = new System.Drawing.Point(12, 172);
 			this.Panel1.Name = "Panel1";
 			this.Panel1.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(312, 264);
+			this.Label4.Location = new System.Drawing.Point(218, 172);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// TabControl1
 			//
-			this.TabControl1.Location = new System.Drawing.Point(12, 390);
+			this.TabControl1.Location = new System.Drawing.Point(12, 298);
 			this.TabControl1.Name = "TabControl1";
 			this.TabControl1.Size = new System.Drawing.Size(780, 300);
 			this.TabControl1.TabIndex = 15;
@@ -283,25 +283,25 @@ namespace EvviZo
 			//
 			// Panel4
 			//
-			this.Panel4.Location = new System.Drawing.Point(12, 696);
+			this.Panel4.Location = new System.Drawing.Point(12, 604);
 			this.Panel4.Name = "Panel4";
 			this.Panel4.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_annotation
 			//
-			this.pnl_annotation.Location = new System.Drawing.Point(218, 696);
+			this.pnl_annotation.Location = new System.Drawing.Point(218, 604);
 			this.pnl_annotation.Name = "pnl_annotation";
 			this.pnl_annotation.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_annotatoin_buttons
 			//
-			this.pnl_annotatoin_buttons.Location = new System.Drawing.Point(424, 696);
+			this.pnl_annotatoin_buttons.Location = new System.Drawing.Point(424, 604);
 			this.pnl_annotatoin_buttons.Name = "pnl_annotatoin_buttons";
 			this.pnl_annotatoin_buttons.Size = new System.Drawing.Size(200, 120);
 			//
 			// btn_anno_text
 			//
-			this.btn_anno_text.Location = new System.Drawing.Point(630, 696);
+			this.btn_anno_text.Location = new System.Drawing.Point(630, 604);
 			this.btn_anno_text.Name = "btn_anno_text";
 			this.btn_anno_text.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_text.TabIndex = 21;
@@ -309,7 +309,7 @@ namespace EvviZo
 			//
 			// btn_anno_ellipse
 			//
-			this.btn_anno_ellipse.Location = new System.Drawing.Point(12, 822);
+			this.btn_anno_ellipse.Location = new System.Drawing.Point(12, 730);
 			this.btn_anno_ellipse.Name = "btn_anno_ellipse";
 			this.btn_anno_ellipse.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_ellipse.TabIndex = 22;
@@ -317,7 +317,7 @@ namespace EvviZo
 			//
 			// btn_anno_arrow
 			//
-			this.btn_anno_arrow.Location = new System.Drawing.Point(106, 822);
+			this.btn_anno_arrow.Location = new System.Drawing.Point(106, 730);
 			this.btn_anno_arrow.Name = "btn_anno_arrow";
 			this.btn_anno_arrow.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_arrow.TabIndex = 23;
@@ -325,7 +325,7 @@ namespace EvviZo
 			//
 			// btn_anno_free
 			//
-			this.btn_anno_free.Location = new System.Drawing.Point(200, 822);
+			this.btn_anno_free.Location = new System.Drawing.Point(200, 730);
 			this.btn_anno_free.Name = "btn_anno_free";
 			this.btn_anno_free.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_free.TabIndex = 24;
@@ -333,7 +333,7 @@ namespace EvviZo
 			//
 			// btn_anno_select
 			//
-			this.btn_anno_select.Location = new System.Drawing.Point(294, 822);
+			this.btn_anno_select.Location = new System.Drawing.Point(294, 730);
 			this.btn_anno_select.Name = "btn_anno_select";
 			this.btn_anno_select.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_select.TabIndex = 25;
@@ -341,7 +341,7 @@ namespace EvviZo
 			//
 			// btn_anno_line
 			//
-			this.btn_anno_line.Location = new System.Drawing.Point(388, 822);
+			this.btn_anno_line.Location = new System.Drawing.Point(388, 730);
 			this.btn_anno_line.Name = "btn_anno_line";
 			this.btn_anno_line.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_line.TabIndex = 26;
@@ -349,7 +349,7 @@ namespace EvviZo
 			//
 			// btn_anno_rect
 			//
-			this.btn_anno_rect.Location = new System.Drawing.Point(482, 822);
+			this.btn_anno_rect.Location = new System.Drawing.Point(482, 730);
 			this.btn_anno_rect.Name = "btn_anno_rect";
 			this.btn_anno_rect.Size = new System.Drawing.Size(88, 28);
 			this.btn_anno_rect.TabIndex = 27;
@@ -357,7 +357,7 @@ namespace EvviZo
 			//
 			// btn_undo_annotation
 			//
-			this.btn_undo_annotation.Location = new System.Drawing.Point(576, 822);
+			this.btn_undo_annotation.Location = new System.Drawing.Point(576, 730);
 			this.btn_undo_annotation.Name = "btn_undo_annotation";
 			this.btn_undo_annotation.Size = new System.Drawing.Size(88, 28);
 			this.btn_undo_annotation.TabIndex = 28;
@@ -365,13 +365,13 @@ namespace EvviZo
 			//
 			// pnl_textmenu
 			//
-			this.pnl_textmenu.Location = new System.Drawing.Point(12, 856);
+			this.pnl_textmenu.Location = new System.Drawing.Point(12, 764);
 			this.pnl_textmenu.Name = "pnl_textmenu";
 			this.pnl_textmenu.Size = new System.Drawing.Size(200, 120);
 			//
 			// btn_textedit
 			//
-			this.btn_textedit.Location = new System.Drawing.Point(218, 856);
+			this.btn_textedit.Location = new System.Drawing.Point(218, 764);
 			this.btn_textedit.Name = "btn_textedit";
 			this.btn_textedit.Size = new System.Drawing.Size(88, 28);
 			this.btn_textedit.TabIndex = 30;
@@ -379,20 +379,20 @@ namespace EvviZo
 			//
 			// nud_fontsize
 			//
-			this.nud_fontsize.Location = new System.Drawing.Point(312, 856);
+			this.nud_fontsize.Location = new System.Drawing.Point(312, 764);
 			this.nud_fontsize.Name = "nud_fontsize";
 			this.nud_fontsize.Size = new System.Drawing.Size(80, 23);
 			this.nud_fontsize.TabIndex = 31;
 			//
 			// Panel3
 			//
-			this.Panel3.Location = new System.Drawing.Point(398, 856);
+			this.Panel3.Location = new System.Drawing.Point(398, 764);
 			this.Panel3.Name = "Panel3";
 			this.Panel3.Size = new System.Drawing.Size(200, 120);
 			//
 			// rbtn_fontsize_l
 			//
-			this.rbtn_fontsize_l.Location = new System.Drawing.Point(604, 856);
+			this.rbtn_fontsize_l.Location = new System.Drawing.Point(604, 764);
 			this.rbtn_fontsize_l.Name = "rbtn_fontsize_l";
 			this.rbtn_fontsize_l.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_fontsize_l.TabIndex = 33;
@@ -400,7 +400,7 @@ namespace EvviZo
 			//
 			// rbtn_fontsize_m
 			//
-			this.rbtn_fontsize_m.Location = new System.Drawing.Point(12, 982);
+			this.rbtn_fontsize_m.Location = new System.Drawing.Point(12, 890);
 			this.rbtn_fontsize_m.Name = "rbtn_fontsize_m";
 			this.rbtn_fontsize_m.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_fontsize_m.TabIndex = 34;
@@ -408,7 +408,7 @@ namespace EvviZo
 			//
 			// rbtn_fontsize_s
 			//
-			this.rbtn_fontsize_s.Location = new System.Drawing.Point(138, 982);
+			this.rbtn_fontsize_s.Location = new System.Drawing.Point(138, 890);
 			this.rbtn_fontsize_s.Name = "rbtn_fontsize_s";
 			this.rbtn_fontsize_s.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_fontsize_s.TabIndex = 35;
@@ -416,187 +416,187 @@ namespace EvviZo
 			//
 			// cbbx_fontname
 			//
-			this.cbbx_fontname.Location = new System.Drawing.Point(264, 982);
+			this.cbbx_fontname.Location = new System.Drawing.Point(264, 890);
 			this.cbbx_fontname.Name = "cbbx_fontname";
 			this.cbbx_fontname.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_fontname.TabIndex = 36;
 			//
 			// cbbx_fontsize
 			//
-			this.cbbx_fontsize.Location = new System.Drawing.Point(430, 982);
+			this.cbbx_fontsize.Location = new System.Drawing.Point(430, 890);
 			this.cbbx_fontsize.Name = "cbbx_fontsize";
 			this.cbbx_fontsize.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_fontsize.TabIndex = 37;
 			//
 			// pnl_linemenu
 			//
-			this.pnl_linemenu.Location = new System.Drawing.Point(596, 982);
+			this.pnl_linemenu.Location = new System.Drawing.Point(596, 890);
 			this.pnl_linemenu.Name = "pnl_linemenu";
 			this.pnl_linemenu.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_arrowangle
 			//
-			this.pnl_arrowangle.Location = new System.Drawing.Point(12, 1108);
+			this.pnl_arrowangle.Location = new System.Drawing.Point(12, 1016);
 			this.pnl_arrowangle.Name = "pnl_arrowangle";
 			this.pnl_arrowangle.Size = new System.Drawing.Size(200, 120);
 			//
 			// pbx_obtuse
 			//
-			this.pbx_obtuse.Location = new System.Drawing.Point(218, 1108);
+			this.pbx_obtuse.Location = new System.Drawing.Point(218, 1016);
 			this.pbx_obtuse.Name = "pbx_obtuse";
 			this.pbx_obtuse.Size = new System.Drawing.Size(100, 100);
 			this.pbx_obtuse.TabStop = false;
 			//
 			// pbx_normal
 			//
-			this.pbx_normal.Location = new System.Drawing.Point(324, 1108);
+			this.pbx_normal.Location = new System.Drawing.Point(324, 1016);
 			this.pbx_normal.Name = "pbx_normal";
 			this.pbx_normal.Size = new System.Drawing.Size(100, 100);
 			this.pbx_normal.TabStop = false;
 			//
 			// pbx_acute
 			//
-			this.pbx_acute.Location = new System.Drawing.Point(430, 1108);
+			this.pbx_acute.Location = new System.Drawing.Point(430, 1016);
 			this.pbx_acute.Name = "pbx_acute";
 			this.pbx_acute.Size = new System.Drawing.Size(100, 100);
 			this.pbx_acute.TabStop = false;
 			//
 			// pnl_linewidth
 			//
-			this.pnl_linewidth.Location = new System.Drawing.Point(536, 1108);
+			this.pnl_linewidth.Location = new System.Drawing.Point(536, 1016);
 			this.pnl_linewidth.Name = "pnl_linewidth";
 			this.pnl_linewidth.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_linewidth12
 			//
-			this.pnl_linewidth12.Location = new System.Drawing.Point(12, 1234);
+			this.pnl_linewidth12.Location = new System.Drawing.Point(12, 1142);
 			this.pnl_linewidth12.Name = "pnl_linewidth12";
 			this.pnl_linewidth12.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label18
 			//
-			this.Label18.Location = new System.Drawing.Point(218, 1234);
+			this.Label18.Location = new System.Drawing.Point(218, 1142);
 			this.Label18.Name = "Label18";
 			this.Label18.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_linewidth3
 			//
-			this.pnl_linewidth3.Location = new System.Drawing.Point(324, 1234);
+			this.pnl_linewidth3.Location = new System.Drawing.Point(324, 1142);
 			this.pnl_linewidth3.Name = "pnl_linewidth3";
 			this.pnl_linewidth3.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label16
 			//
-			this.Label16.Location = new System.Drawing.Point(530, 1234);
+			this.Label16.Location = new System.Drawing.Point(530, 1142);
 			this.Label16.Name = "Label16";
 			this.Label16.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_linewidth7
 			//
-			this.pnl_linewidth7.Location = new System.Drawing.Point(12, 1360);
+			this.pnl_linewidth7.Location = new System.Drawing.Point(12, 1268);
 			this.pnl_linewidth7.Name = "pnl_linewidth7";
 			this.pnl_linewidth7.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label17
 			//
-			this.Label17.Location = new System.Drawing.Point(218, 1360);
+			this.Label17.Location = new System.Drawing.Point(218, 1268);
 			this.Label17.Name = "Label17";
 			this.Label17.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_linewidth20
 			//
-			this.pnl_linewidth20.Location = new System.Drawing.Point(324, 1360);
+			this.pnl_linewidth20.Location = new System.Drawing.Point(324, 1268);
 			this.pnl_linewidth20.Name = "pnl_linewidth20";
 			this.pnl_linewidth20.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label19
 			//
-			this.Label19.Location = new System.Drawing.Point(530, 1360);
+			this.Label19.Location = new System.Drawing.Point(530, 1268);
 			this.Label19.Name = "Label19";
 			this.Label19.Size = new System.Drawing.Size(100, 20);
 			//
 			// Panel15
 			//
-			this.Panel15.Location = new System.Drawing.Point(12, 1486);
+			this.Panel15.Location = new System.Drawing.Point(12, 1394);
 			this.Panel15.Name = "Panel15";
 			this.Panel15.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_linecolor
 			//
-			this.pnl_linecolor.Location = new System.Drawing.Point(218, 1486);
+			this.pnl_linecolor.Location = new System.Drawing.Point(218, 1394);
 			this.pnl_linecolor.Name = "pnl_linecolor";
-			this.pnl_linecolor.Size = new System.Drawing.Size(200, 120);
+			this.pnl_linecolor.Size = new System.Drawing.Size(372, 124);
 			//
 			// Label11
 			//
-			this.Label11.Location = new System.Drawing.Point(424, 1486);
+			this.Label11.Location = new System.Drawing.Point(596, 1394);
 			this.Label11.Name = "Label11";
 			this.Label11.Size = new System.Drawing.Size(100, 20);
 			//
 			// pbx_linecolor
 			//
-			this.pbx_linecolor.Location = new System.Drawing.Point(530, 1486);
+			this.pbx_linecolor.Location = new System.Drawing.Point(6, 18);
 			this.pbx_linecolor.Name = "pbx_linecolor";
 			this.pbx_linecolor.Size = new System.Drawing.Size(100, 100);
 			this.pbx_linecolor.TabStop = false;
 			//
 			// Label20
 			//
-			this.Label20.Location = new System.Drawing.Point(636, 1486);
+			this.Label20.Location = new System.Drawing.Point(12, 1524);
 			this.Label20.Name = "Label20";
 			this.Label20.Size = new System.Drawing.Size(100, 20);
 			//
 			// pbx_palette_white
 			//
-			this.pbx_palette_white.Location = new System.Drawing.Point(12, 1612);
+			this.pbx_palette_white.Location = new System.Drawing.Point(118, 1524);
 			this.pbx_palette_white.Name = "pbx_palette_white";
 			this.pbx_palette_white.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_white.TabStop = false;
 			//
 			// pbx_palette_green
 			//
-			this.pbx_palette_green.Location = new System.Drawing.Point(118, 1612);
+			this.pbx_palette_green.Location = new System.Drawing.Point(224, 1524);
 			this.pbx_palette_green.Name = "pbx_palette_green";
 			this.pbx_palette_green.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_green.TabStop = false;
 			//
 			// pbx_palette_yellow
 			//
-			this.pbx_palette_yellow.Location = new System.Drawing.Point(224, 1612);
+			this.pbx_palette_yellow.Location = new System.Drawing.Point(330, 1524);
 			this.pbx_palette_yellow.Name = "pbx_palette_yellow";
 			this.pbx_palette_yellow.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_yellow.TabStop = false;
 			//
 			// pbx_palette_black
 			//
-			this.pbx_palette_black.Location = new System.Drawing.Point(330, 1612);
+			this.pbx_palette_black.Location = new System.Drawing.Point(436, 1524);
 			this.pbx_palette_black.Name = "pbx_palette_black";
 			this.pbx_palette_black.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_black.TabStop = false;
 			//
 			// pbx_palette_blue
 			//
-			this.pbx_palette_blue.Location = new System.Drawing.Point(436, 1612);
+			this.pbx_palette_blue.Location = new System.Drawing.Point(542, 1524);
 			this.pbx_palette_blue.Name = "pbx_palette_blue";
 			this.pbx_palette_blue.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_blue.TabStop = false;
 			//
 			// pbx_palette_red
 			//
-			this.pbx_palette_red.Location = new System.Drawing.Point(542, 1612);
+			this.pbx_palette_red.Location = new System.Drawing.Point(648, 1524);
 			this.pbx_palette_red.Name = "pbx_palette_red";
 			this.pbx_palette_red.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_red.TabStop = false;
 			//
 			// pnl_anntatoin_switch
 			//
-			this.pnl_anntatoin_switch.Location = new System.Drawing.Point(12, 1718);
+			this.pnl_anntatoin_switch.Location = new System.Drawing.Point(12, 1630);
 			this.pnl_anntatoin_switch.Name = "pnl_anntatoin_switch";
 			this.pnl_anntatoin_switch.Size = new System.Drawing.Size(200, 120);
 			//
 			// rbtn_anno_off
 			//
-			this.rbtn_anno_off.Location = new System.Drawing.Point(218, 1718);
+			this.rbtn_anno_off.Location = new System.Drawing.Point(218, 1630);
 			this.rbtn_anno_off.Name = "rbtn_anno_off";
 			this.rbtn_anno_off.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_anno_off.TabIndex = 64;
@@ -604,7 +604,7 @@ namespace EvviZo
 			//
 			// rbtn_anno_on
 			//
-			this.rbtn_anno_on.Location = new System.Drawing.Point(344, 1718);
+			this.rbtn_anno_on.Location = new System.Drawing.Point(344, 1630);
 			this.rbtn_anno_on.Name = "rbtn_anno_on";
 			this.rbtn_anno_on.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_anno_on.TabIndex = 65;
@@ -612,13 +612,13 @@ namespace EvviZo
 			//
 			// Panel5
 			//
-			this.Panel5.Location = new System.Drawing.Point(470, 1718);
+			this.Panel5.Location = new System.Drawing.Point(470, 1630);
 			this.Panel5.Name = "Panel5";
 			this.Panel5.Size = new System.Drawing.Size(200, 120);
 			//
 			// btn_p2_cancel
 			//
-			this.btn_p2_cancel.Location = new System.Drawing.Point(676, 1718);
+			this.btn_p2_cancel.Location = new System.Drawing.Point(676, 1630);
 			this.btn_p2_cancel.Name = "btn_p2_cancel";
 			this.btn_p2_cancel.Size = new System.Drawing.Size(88, 28);
 			this.btn_p2_cancel.TabIndex = 67;
@@ -626,7 +626,7 @@ namespace EvviZo
 			//
 			// btn_p2_add
 			//
-			this.btn_p2_add.Location = new System.Drawing.Point(12, 1844);
+			this.btn_p2_add.Location = new System.Drawing.Point(12, 1756);
 			this.btn_p2_add.Name = "btn_p2_add";
 			this.btn_p2_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_p2_add.TabIndex = 68;
@@ -634,7 +634,7 @@ namespace EvviZo
 			//
 			// Button11
 			//
-			this.Button11.Location = new System.Drawing.Point(106, 1844);
+			this.Button11.Location = new System.Drawing.Point(106, 1756);
 			this.Button11.Name = "Button11";
 			this.Button11.Size = new System.Drawing.Size(88, 28);
 			this.Button11.TabIndex = 69;
@@ -642,7 +642,7 @@ namespace EvviZo
 			//
 			// btn_dummy
 			//
-			this.btn_dummy.Location = new System.Drawing.Point(200, 1844);
+			this.btn_dummy.Location = new System.Drawing.Point(200, 1756);
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(88, 28);
 			this.btn_dummy.TabIndex = 70;
@@ -650,7 +650,7 @@ namespace EvviZo
 			//
 			// btn_p2_edit
 			//
-			this.btn_p2_edit.Location = new System.Drawing.Point(294, 1844);
+			this.btn_p2_edit.Location = new System.Drawing.Point(294, 1756);
 			this.btn_p2_edit.Name = "btn_p2_edit";
 			this.btn_p2_edit.Size = new System.Drawing.Size(88, 28);
 			this.btn_p2_edit.TabIndex = 71;
@@ -658,14 +658,14 @@ namespace EvviZo
 			//
 			// gbx_DEBUG
 			//
-			this.gbx_DEBUG.Location = new System.Drawing.Point(388, 1844);
+			this.gbx_DEBUG.Location = new System.Drawing.Point(388, 1756);
 			this.gbx_DEBUG.Name = "gbx_DEBUG";
-			this.gbx_DEBUG.Size = new System.Drawing.Size(200, 120);
+			this.gbx_DEBUG.Size = new System.Drawing.Size(372, 47);
 			this.gbx_DEBUG.TabStop = false;
 			//
 			// Button2
 			//
-			this.Button2.Location = new System.Drawing.Point(594, 1844);
+			this.Button2.Location = new System.Drawing.Point(12, 1809);
 			this.Button2.Name = "Button2";
 			this.Button2.Size = new System.Drawing.Size(88, 28);
 			this.Button2.TabIndex = 73;
@@ -673,21 +673,21 @@ namespace EvviZo
 			//
 			// ImageKit1
 			//
-			this.ImageKit1.Location = new System.Drawing.Point(12, 1970);
+			this.ImageKit1.Location = new System.Drawing.Point(106, 1809);
 			this.ImageKit1.Name = "ImageKit1";
 			this.ImageKit1.Size = new System.Drawing.Size(200, 200);
 			this.ImageKit1.TabIndex = 74;
 			//
 			// VScrollBar1
 			//
-			this.VScrollBar1.Location = new System.Drawing.Point(218, 1970);
+			this.VScrollBar1.Location = new System.Drawing.Point(312, 1809);
 			this.VScrollBar1.Name = "VScrollBar1";
 			this.VScrollBar1.Size = new System.Drawing.Size(17, 100);
 			this.VScrollBar1.TabIndex = 75;
 			//
 			// Button1
 			//
-			this.Button1.Location = new System.Drawing.Point(241, 1970);
+			this.Button1.Location = new System.Drawing.Point(335, 1809);
 			this.Button1.Name = "Button1";
 			this.Button1.Size = new System.Drawing.Size(88, 28);
 			this.Button1.TabIndex = 76;
@@ -695,33 +695,33 @@ namespace EvviZo
 			//
 			// lbl_p1_msg_none_user
 			//
-			this.lbl_p1_msg_none_user.Location = new System.Drawing.Point(335, 1970);
+			this.lbl_p1_msg_none_user.Location = new System.Drawing.Point(429, 1809);
 			this.lbl_p1_msg_none_user.Name = "lbl_p1_msg_none_user";
 			this.lbl_p1_msg_none_user.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_med_term
 			//
-			this.pnl_med_term.Location = new System.Drawing.Point(441, 1970);
+			this.pnl_med_term.Location = new System.Drawing.Point(12, 2015);
 			this.pnl_med_term.Name = "pnl_med_term";
-			this.pnl_med_term.Size = new System.Drawing.Size(200, 120);
+			this.pnl_med_term.Size = new System.Drawing.Size(372, 255);
 			//
 			// c1fg_med_term
 			//
-			this.c1fg_med_term.Location = new System.Drawing.Point(12, 2176);
+			this.c1fg_med_term.Location = new System.Drawing.Point(6, 22);
 			this.c1fg_med_term.Name = "c1fg_med_term";
 			this.c1fg_med_term.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_med_term.TabIndex = 79;
 			//
 			// GroupBox1
 			//
-			this.GroupBox1.Location = new System.Drawing.Point(418, 2176);
+			this.GroupBox1.Location = new System.Drawing.Point(390, 2015);
 			this.GroupBox1.Name = "GroupBox1";
 			this.GroupBox1.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox1.TabStop = false;
 			//
 			// rbtn_med_record
 			//
-			this.rbtn_med_record.Location = new System.Drawing.Point(624, 2176);
+			this.rbtn_med_record.Location = new System.Drawing.Point(596, 2015);
 			this.rbtn_med_record.Name = "rbtn_med_record";
 			this.rbtn_med_record.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_med_record.TabIndex = 81;
@@ -729,7 +729,7 @@ namespace EvviZo
 			//
 			// rbtn_diagnosis
 			//
-			this.rbtn_diagnosis.Location = new System.Drawing.Point(12, 2382);
+			this.rbtn_diagnosis.Location = new System.Drawing.Point(12, 2276);
 			this.rbtn_diagnosis.Name = "rbtn_diagnosis";
 			this.rbtn_diagnosis.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_diagnosis.TabIndex = 82;
@@ -737,7 +737,7 @@ namespace EvviZo
 			//
 			// rbtn_symptom
 			//
-			this.rbtn_symptom.Location = new System.Drawing.Point(138, 2382);
+			this.rbtn_symptom.Location = new System.Drawing.Point(138, 2276);
 			this.rbtn_symptom.Name = "rbtn_symptom";
 			this.rbtn_symptom.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_symptom.TabIndex = 83;
@@ -745,7 +745,7 @@ namespace EvviZo
 			//
 			// rbtn_chf_comp
 			//
-			this.rbtn_chf_comp.Location = new System.Drawing.Point(264, 2382);
+			this.rbtn_chf_comp.Location = new System.Drawing.Point(264, 2276);
 			this.rbtn_chf_comp.Name = "rbtn_chf_comp";
 			this.rbtn_chf_comp.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_chf_comp.TabIndex = 84;
@@ -753,20 +753,20 @@ namespace EvviZo
 			//
 			// cbbx_med_term_category
 			//
-			this.cbbx_med_term_category.Location = new System.Drawing.Point(390, 2382);
+			this.cbbx_med_term_category.Location = new System.Drawing.Point(6, 226);
 			this.cbbx_med_term_category.Name = "cbbx_med_term_category";
 			this.cbbx_med_term_category.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_med_term_category.TabIndex = 85;
 			//
 			// Label3
 			//
-			this.Label3.Location = new System.Drawing.Point(556, 2382);
+			this.Label3.Location = new System.Drawing.Point(390, 2276);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(100, 20);
 			//
 			// Button3
 			//
-			this.Button3.Location = new System.Drawing.Point(662, 2382);
+			this.Button3.Location = new System.Drawing.Point(496, 2276);
 			this.Button3.Name = "Button3";
 			this.Button3.Size = new System.Drawing.Size(88, 28);
 			this.Button3.TabIndex = 87;
@@ -774,20 +774,20 @@ namespace EvviZo
 			//
 			// gbx_DEBUG_99
 			//
-			this.gbx_DEBUG_99.Location = new System.Drawing.Point(12, 2416);
+			this.gbx_DEBUG_99.Location = new System.Drawing.Point(6, 18);
 			this.gbx_DEBUG_99.Name = "gbx_DEBUG_99";
 			this.gbx_DEBUG_99.Size = new System.Drawing.Size(200, 120);
 			this.gbx_DEBUG_99.TabStop = false;
 			//
 			// Label2
 			//
-			this.Label2.Location = new System.Drawing.Point(218, 2416);
+			this.Label2.Location = new System.Drawing.Point(590, 2276);
 			this.Label2.Name = "Label2";
 			this.Label2.Size = new System.Drawing.Size(100, 20);
 			//
 			// Button4
 			//
-			this.Button4.Location = new System.Drawing.Point(324, 2416);
+			this.Button4.Location = new System.Drawing.Point(696, 2276);
 			this.Button4.Name = "Button4";
 			this.Button4.Size = new System.Drawing.Size(88, 28);
 			this.Button4.TabIndex = 90;
@@ -795,32 +795,32 @@ namespace EvviZo
 			//
 			// gbx_p1_user_img_add
 			//
-			this.gbx_p1_user_img_add.Location = new System.Drawing.Point(418, 2416);
+			this.gbx_p1_user_img_add.Location = new System.Drawing.Point(12, 2310);
 			this.gbx_p1_user_img_add.Name = "gbx_p1_user_img_add";
-			this.gbx_p1_user_img_add.Size = new System.Drawing.Size(200, 120);
+			this.gbx_p1_user_img_add.Size = new System.Drawing.Size(372, 52);
 			this.gbx_p1_user_img_add.TabStop = false;
 			//
 			// Label6
 			//
-			this.Label6.Location = new System.Drawing.Point(624, 2416);
+			this.Label6.Location = new System.Drawing.Point(390, 2310);
 			this.Label6.Name = "Label6";
 			this.Label6.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label7
 			//
-			this.Label7.Location = new System.Drawing.Point(12, 2542);
+			this.Label7.Location = new System.Drawing.Point(496, 2310);
 			this.Label7.Name = "Label7";
 			this.Label7.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_p1_user_img_count
 			//
-			this.lbl_p1_user_img_count.Location = new System.Drawing.Point(118, 2542);
+			this.lbl_p1_user_img_count.Location = new System.Drawing.Point(602, 2310);
 			this.lbl_p1_user_img_count.Name = "lbl_p1_user_img_count";
 			this.lbl_p1_user_img_count.Size = new System.Drawing.Size(100, 20);
 			//
 			// CurrentThumbControl
 			//
-			this.CurrentThumbControl.Location = new System.Drawing.Point(224, 2542);
+			this.CurrentThumbControl.Location = new System.Drawing.Point(708, 2310);
 			this.CurrentThumbControl.Name = "CurrentThumbControl";
 			this.CurrentThumbControl.Size = new System.Drawing.Size(88, 28);
 			this.CurrentThumbControl.TabIndex = 95;
@@ -828,24 +828,30 @@ namespace EvviZo
 			//
 			// __pnl_textedit
 			//
-			this.__pnl_textedit.Location = new System.Drawing.Point(318, 2542);
+			this.__pnl_textedit.Location = new System.Drawing.Point(12, 2368);
 			this.__pnl_textedit.Name = "__pnl_textedit";
 			this.__pnl_textedit.Size = new System.Drawing.Size(200, 120);
 			//
 			// __pbx_annotation_color
 			//
-			this.__pbx_annotation_color.Location = new System.Drawing.Point(524, 2542);
+			this.__pbx_annotation_color.Location = new System.Drawing.Point(218, 2368);
 			this.__pbx_annotation_color.Name = "__pbx_annotation_color";
 			this.__pbx_annotation_color.Size = new System.Drawing.Size(100, 100);
 			this.__pbx_annotation_color.TabStop = false;
+			this.gbx_p1_user_img_add.Controls.Add(this.btn_p1_user_img_add);
+			this.pnl_p1_thumbnail.Controls.Add(this.lbl_p1_thumbnail_title);
 			this.TabControl1.Controls.Add(this.TabPage1);
 			this.TabControl1.Controls.Add(this.TabPage2);
+			this.pnl_linecolor.Controls.Add(this.pbx_linecolor);
+			this.pnl_med_term.Controls.Add(this.c1fg_med_term);
+			this.pnl_med_term.Controls.Add(this.cbbx_med_term_category);
+			this.gbx_DEBUG.Controls.Add(this.gbx_DEBUG_99);
 			//
 			// DialogEkarteSchemaAddEdit
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 2674);
+			this.ClientSize = new System.Drawing.Size(820, 2500);
 			this.Controls.Add(this.__pbx_annotation_color);
 			this.Controls.Add(this.__pnl_textedit);
 			this.Controls.Add(this.CurrentThumbControl);
@@ -855,16 +861,13 @@ namespace EvviZo
 			this.Controls.Add(this.gbx_p1_user_img_add);
 			this.Controls.Add(this.Button4);
 			this.Controls.Add(this.Label2);
-			this.Controls.Add(this.gbx_DEBUG_99);
 			this.Controls.Add(this.Button3);
 			this.Controls.Add(this.Label3);
-			this.Controls.Add(this.cbbx_med_term_category);
 			this.Controls.Add(this.rbtn_chf_comp);
 			this.Controls.Add(this.rbtn_symptom);
 			this.Controls.Add(this.rbtn_diagnosis);
 			this.Controls.Add(this.rbtn_med_record);
 			this.Controls.Add(this.GroupBox1);
-			this.Controls.Add(this.c1fg_med_term);
 			this.Controls.Add(this.pnl_med_term);
 			this.Controls.Add(this.lbl_p1_msg_none_user);
 			this.Controls.Add(this.Button1);
@@ -888,7 +891,6 @@ namespace EvviZo
 			this.Controls.Add(this.pbx_palette_green);
 			this.Controls.Add(this.pbx_palette_white);
 			this.Controls.Add(this.Label20);
-			this.Controls.Add(this.pbx_linecolor);
 			this.Controls.Add(this.Label11);
 			this.Controls.Add(this.pnl_linecolor);
 			this.Controls.Add(this.Panel15);
@@ -937,8 +939,6 @@ namespace EvviZo
 			this.Controls.Add(this.btn_p1_category_all);
 			this.Controls.Add(this.Label1);
 			this.Controls.Add(this.pnl_p1_thumbnail);
-			this.Controls.Add(this.lbl_p1_thumbnail_title);
-			this.Controls.Add(this.btn_p1_user_img_add);
 			this.Controls.Add(this.btn_p1_next);
 			this.Controls.Add(this.btn_p1_cancel);
 			this.Controls.Add(this.Panel2);
@@ -976,6 +976,122 @@ namespace EvviZo
 			this.gbx_p1_user_img_add.ResumeLayout(false);
 			this.__pnl_textedit.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void rbtn_anno_off_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_anno_on_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void ImageKit1_MouseUp(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void ImageKit1_MouseMove(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void ImageKit1_DragDrop(object sender, DragEventArgs e)
+		{
+		}
+
+		private void ImageKit1_MouseDown(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void ImageKit1_KeyDown(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void context_item_movefront_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void context_item_moveforwardone_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void context_item_movebackone_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void context_item_moveback_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_category_all_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void context_item_delete_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_med_term_MouseDoubleClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void cbbx_med_term_category_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_category_dog_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_category_cat_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_category_eyetooth_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_category_other_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_category_user_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_undo_annotation_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_textedit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_p1_next_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_fontname_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_fontname_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_fontsize_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_fontsize_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void cbbx_fontsize_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteSchemaAddEdit_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

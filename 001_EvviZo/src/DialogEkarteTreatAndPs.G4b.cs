@@ -224,53 +224,53 @@ namespace EvviZo
 			//
 			// lbl_dose
 			//
-			this.lbl_dose.Location = new System.Drawing.Point(12, 344);
+			this.lbl_dose.Location = new System.Drawing.Point(6, 18);
 			this.lbl_dose.Name = "lbl_dose";
 			this.lbl_dose.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_name
 			//
-			this.tbx_name.Location = new System.Drawing.Point(118, 344);
+			this.tbx_name.Location = new System.Drawing.Point(12, 344);
 			this.tbx_name.Name = "tbx_name";
 			this.tbx_name.Size = new System.Drawing.Size(160, 23);
 			this.tbx_name.TabIndex = 10;
 			//
 			// tbx_amount1
 			//
-			this.tbx_amount1.Location = new System.Drawing.Point(284, 344);
+			this.tbx_amount1.Location = new System.Drawing.Point(178, 344);
 			this.tbx_amount1.Name = "tbx_amount1";
 			this.tbx_amount1.Size = new System.Drawing.Size(160, 23);
 			this.tbx_amount1.TabIndex = 11;
 			//
 			// pnl_admin_method
 			//
-			this.pnl_admin_method.Location = new System.Drawing.Point(450, 344);
+			this.pnl_admin_method.Location = new System.Drawing.Point(344, 344);
 			this.pnl_admin_method.Name = "pnl_admin_method";
 			this.pnl_admin_method.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_admin_count
 			//
-			this.pnl_admin_count.Location = new System.Drawing.Point(12, 470);
+			this.pnl_admin_count.Location = new System.Drawing.Point(550, 344);
 			this.pnl_admin_count.Name = "pnl_admin_count";
 			this.pnl_admin_count.Size = new System.Drawing.Size(200, 120);
 			//
 			// updown_dose_days
 			//
-			this.updown_dose_days.Location = new System.Drawing.Point(218, 470);
+			this.updown_dose_days.Location = new System.Drawing.Point(110, 18);
 			this.updown_dose_days.Name = "updown_dose_days";
 			this.updown_dose_days.Size = new System.Drawing.Size(80, 23);
 			this.updown_dose_days.TabIndex = 14;
 			//
 			// updown_dose_count
 			//
-			this.updown_dose_count.Location = new System.Drawing.Point(304, 470);
+			this.updown_dose_count.Location = new System.Drawing.Point(194, 18);
 			this.updown_dose_count.Name = "updown_dose_count";
 			this.updown_dose_count.Size = new System.Drawing.Size(80, 23);
 			this.updown_dose_count.TabIndex = 15;
 			//
 			// rbtn_admin_IM
 			//
-			this.rbtn_admin_IM.Location = new System.Drawing.Point(390, 470);
+			this.rbtn_admin_IM.Location = new System.Drawing.Point(12, 470);
 			this.rbtn_admin_IM.Name = "rbtn_admin_IM";
 			this.rbtn_admin_IM.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IM.TabIndex = 16;
@@ -278,7 +278,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_PO
 			//
-			this.rbtn_admin_PO.Location = new System.Drawing.Point(516, 470);
+			this.rbtn_admin_PO.Location = new System.Drawing.Point(138, 470);
 			this.rbtn_admin_PO.Name = "rbtn_admin_PO";
 			this.rbtn_admin_PO.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_PO.TabIndex = 17;
@@ -286,7 +286,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_IV
 			//
-			this.rbtn_admin_IV.Location = new System.Drawing.Point(642, 470);
+			this.rbtn_admin_IV.Location = new System.Drawing.Point(264, 470);
 			this.rbtn_admin_IV.Name = "rbtn_admin_IV";
 			this.rbtn_admin_IV.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IV.TabIndex = 18;
@@ -294,7 +294,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_SC
 			//
-			this.rbtn_admin_SC.Location = new System.Drawing.Point(12, 596);
+			this.rbtn_admin_SC.Location = new System.Drawing.Point(390, 470);
 			this.rbtn_admin_SC.Name = "rbtn_admin_SC";
 			this.rbtn_admin_SC.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SC.TabIndex = 19;
@@ -302,7 +302,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_QID
 			//
-			this.rbtn_admin_QID.Location = new System.Drawing.Point(138, 596);
+			this.rbtn_admin_QID.Location = new System.Drawing.Point(516, 470);
 			this.rbtn_admin_QID.Name = "rbtn_admin_QID";
 			this.rbtn_admin_QID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_QID.TabIndex = 20;
@@ -310,7 +310,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_SID
 			//
-			this.rbtn_admin_SID.Location = new System.Drawing.Point(264, 596);
+			this.rbtn_admin_SID.Location = new System.Drawing.Point(642, 470);
 			this.rbtn_admin_SID.Name = "rbtn_admin_SID";
 			this.rbtn_admin_SID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SID.TabIndex = 21;
@@ -318,7 +318,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_TID
 			//
-			this.rbtn_admin_TID.Location = new System.Drawing.Point(390, 596);
+			this.rbtn_admin_TID.Location = new System.Drawing.Point(12, 496);
 			this.rbtn_admin_TID.Name = "rbtn_admin_TID";
 			this.rbtn_admin_TID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_TID.TabIndex = 22;
@@ -326,7 +326,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_BID
 			//
-			this.rbtn_admin_BID.Location = new System.Drawing.Point(516, 596);
+			this.rbtn_admin_BID.Location = new System.Drawing.Point(138, 496);
 			this.rbtn_admin_BID.Name = "rbtn_admin_BID";
 			this.rbtn_admin_BID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_BID.TabIndex = 23;
@@ -334,31 +334,31 @@ namespace EvviZo
 			//
 			// Label1
 			//
-			this.Label1.Location = new System.Drawing.Point(642, 596);
+			this.Label1.Location = new System.Drawing.Point(264, 496);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label2
 			//
-			this.Label2.Location = new System.Drawing.Point(12, 622);
+			this.Label2.Location = new System.Drawing.Point(370, 496);
 			this.Label2.Name = "Label2";
 			this.Label2.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_dose0
 			//
-			this.pnl_dose0.Location = new System.Drawing.Point(118, 622);
+			this.pnl_dose0.Location = new System.Drawing.Point(476, 496);
 			this.pnl_dose0.Name = "pnl_dose0";
 			this.pnl_dose0.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_amount_unit
 			//
-			this.pnl_amount_unit.Location = new System.Drawing.Point(324, 622);
+			this.pnl_amount_unit.Location = new System.Drawing.Point(12, 622);
 			this.pnl_amount_unit.Name = "pnl_amount_unit";
 			this.pnl_amount_unit.Size = new System.Drawing.Size(200, 120);
 			//
 			// rbtn_unit_packet
 			//
-			this.rbtn_unit_packet.Location = new System.Drawing.Point(530, 622);
+			this.rbtn_unit_packet.Location = new System.Drawing.Point(218, 622);
 			this.rbtn_unit_packet.Name = "rbtn_unit_packet";
 			this.rbtn_unit_packet.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_packet.TabIndex = 28;
@@ -366,7 +366,7 @@ namespace EvviZo
 			//
 			// rbtn_unit_TANNI
 			//
-			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(656, 622);
+			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(344, 622);
 			this.rbtn_unit_TANNI.Name = "rbtn_unit_TANNI";
 			this.rbtn_unit_TANNI.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_TANNI.TabIndex = 29;
@@ -374,7 +374,7 @@ namespace EvviZo
 			//
 			// rbtn_unit_count
 			//
-			this.rbtn_unit_count.Location = new System.Drawing.Point(12, 748);
+			this.rbtn_unit_count.Location = new System.Drawing.Point(470, 622);
 			this.rbtn_unit_count.Name = "rbtn_unit_count";
 			this.rbtn_unit_count.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_count.TabIndex = 30;
@@ -382,7 +382,7 @@ namespace EvviZo
 			//
 			// rbtn_unit_mg
 			//
-			this.rbtn_unit_mg.Location = new System.Drawing.Point(138, 748);
+			this.rbtn_unit_mg.Location = new System.Drawing.Point(596, 622);
 			this.rbtn_unit_mg.Name = "rbtn_unit_mg";
 			this.rbtn_unit_mg.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_mg.TabIndex = 31;
@@ -390,7 +390,7 @@ namespace EvviZo
 			//
 			// rbtn_unit_ml
 			//
-			this.rbtn_unit_ml.Location = new System.Drawing.Point(264, 748);
+			this.rbtn_unit_ml.Location = new System.Drawing.Point(12, 748);
 			this.rbtn_unit_ml.Name = "rbtn_unit_ml";
 			this.rbtn_unit_ml.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_ml.TabIndex = 32;
@@ -398,7 +398,7 @@ namespace EvviZo
 			//
 			// rbtn_admin_One
 			//
-			this.rbtn_admin_One.Location = new System.Drawing.Point(390, 748);
+			this.rbtn_admin_One.Location = new System.Drawing.Point(138, 748);
 			this.rbtn_admin_One.Name = "rbtn_admin_One";
 			this.rbtn_admin_One.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_One.TabIndex = 33;
@@ -406,13 +406,13 @@ namespace EvviZo
 			//
 			// pnl_ps_input
 			//
-			this.pnl_ps_input.Location = new System.Drawing.Point(516, 748);
+			this.pnl_ps_input.Location = new System.Drawing.Point(264, 748);
 			this.pnl_ps_input.Name = "pnl_ps_input";
 			this.pnl_ps_input.Size = new System.Drawing.Size(200, 120);
 			//
 			// btn_add
 			//
-			this.btn_add.Location = new System.Drawing.Point(12, 874);
+			this.btn_add.Location = new System.Drawing.Point(470, 748);
 			this.btn_add.Name = "btn_add";
 			this.btn_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_add.TabIndex = 35;
@@ -421,20 +421,20 @@ namespace EvviZo
 			//
 			// c1fg_prescription_list
 			//
-			this.c1fg_prescription_list.Location = new System.Drawing.Point(106, 874);
+			this.c1fg_prescription_list.Location = new System.Drawing.Point(12, 874);
 			this.c1fg_prescription_list.Name = "c1fg_prescription_list";
 			this.c1fg_prescription_list.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_prescription_list.TabIndex = 36;
 			//
 			// Label3
 			//
-			this.Label3.Location = new System.Drawing.Point(512, 874);
+			this.Label3.Location = new System.Drawing.Point(418, 874);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_search
 			//
-			this.tbx_search.Location = new System.Drawing.Point(618, 874);
+			this.tbx_search.Location = new System.Drawing.Point(524, 874);
 			this.tbx_search.Name = "tbx_search";
 			this.tbx_search.Size = new System.Drawing.Size(160, 23);
 			this.tbx_search.TabIndex = 38;
@@ -762,19 +762,19 @@ namespace EvviZo
 			//
 			// lbl_ps_caution
 			//
-			this.lbl_ps_caution.Location = new System.Drawing.Point(12, 1715);
+			this.lbl_ps_caution.Location = new System.Drawing.Point(6, 18);
 			this.lbl_ps_caution.Name = "lbl_ps_caution";
 			this.lbl_ps_caution.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_ps_caution
 			//
-			this.pnl_ps_caution.Location = new System.Drawing.Point(118, 1715);
+			this.pnl_ps_caution.Location = new System.Drawing.Point(12, 1715);
 			this.pnl_ps_caution.Name = "pnl_ps_caution";
-			this.pnl_ps_caution.Size = new System.Drawing.Size(200, 120);
+			this.pnl_ps_caution.Size = new System.Drawing.Size(372, 44);
 			//
 			// C1DockingTab1
 			//
-			this.C1DockingTab1.Location = new System.Drawing.Point(12, 1841);
+			this.C1DockingTab1.Location = new System.Drawing.Point(12, 1765);
 			this.C1DockingTab1.Name = "C1DockingTab1";
 			this.C1DockingTab1.Size = new System.Drawing.Size(780, 300);
 			this.C1DockingTab1.TabIndex = 86;
@@ -785,33 +785,33 @@ namespace EvviZo
 			//
 			// pnl_spec_detail_simple
 			//
-			this.pnl_spec_detail_simple.Location = new System.Drawing.Point(12, 2147);
+			this.pnl_spec_detail_simple.Location = new System.Drawing.Point(12, 2071);
 			this.pnl_spec_detail_simple.Name = "pnl_spec_detail_simple";
-			this.pnl_spec_detail_simple.Size = new System.Drawing.Size(200, 120);
+			this.pnl_spec_detail_simple.Size = new System.Drawing.Size(372, 228);
 			//
 			// cbbx_specselect_edit_disp
 			//
-			this.cbbx_specselect_edit_disp.Location = new System.Drawing.Point(218, 2147);
+			this.cbbx_specselect_edit_disp.Location = new System.Drawing.Point(390, 2071);
 			this.cbbx_specselect_edit_disp.Name = "cbbx_specselect_edit_disp";
 			this.cbbx_specselect_edit_disp.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_specselect_edit_disp.TabIndex = 89;
 			//
 			// cbbx_specselect
 			//
-			this.cbbx_specselect.Location = new System.Drawing.Point(384, 2147);
+			this.cbbx_specselect.Location = new System.Drawing.Point(556, 2071);
 			this.cbbx_specselect.Name = "cbbx_specselect";
 			this.cbbx_specselect.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_specselect.TabIndex = 90;
 			//
 			// Label23
 			//
-			this.Label23.Location = new System.Drawing.Point(550, 2147);
+			this.Label23.Location = new System.Drawing.Point(12, 2305);
 			this.Label23.Name = "Label23";
 			this.Label23.Size = new System.Drawing.Size(100, 20);
 			//
 			// c1fg_spec_detail_simple
 			//
-			this.c1fg_spec_detail_simple.Location = new System.Drawing.Point(12, 2273);
+			this.c1fg_spec_detail_simple.Location = new System.Drawing.Point(6, 22);
 			this.c1fg_spec_detail_simple.Name = "c1fg_spec_detail_simple";
 			this.c1fg_spec_detail_simple.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_spec_detail_simple.TabIndex = 92;
@@ -822,19 +822,19 @@ namespace EvviZo
 			//
 			// pnl_ekarte_account
 			//
-			this.pnl_ekarte_account.Location = new System.Drawing.Point(418, 2273);
+			this.pnl_ekarte_account.Location = new System.Drawing.Point(118, 2305);
 			this.pnl_ekarte_account.Name = "pnl_ekarte_account";
 			this.pnl_ekarte_account.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label37
 			//
-			this.Label37.Location = new System.Drawing.Point(624, 2273);
+			this.Label37.Location = new System.Drawing.Point(324, 2305);
 			this.Label37.Name = "Label37";
 			this.Label37.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_dummy
 			//
-			this.btn_dummy.Location = new System.Drawing.Point(12, 2479);
+			this.btn_dummy.Location = new System.Drawing.Point(430, 2305);
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(88, 28);
 			this.btn_dummy.TabIndex = 96;
@@ -842,7 +842,7 @@ namespace EvviZo
 			//
 			// lbl_DEBUG
 			//
-			this.lbl_DEBUG.Location = new System.Drawing.Point(106, 2479);
+			this.lbl_DEBUG.Location = new System.Drawing.Point(524, 2305);
 			this.lbl_DEBUG.Name = "lbl_DEBUG";
 			this.lbl_DEBUG.Size = new System.Drawing.Size(100, 20);
 			//
@@ -852,25 +852,25 @@ namespace EvviZo
 			//
 			// Label26
 			//
-			this.Label26.Location = new System.Drawing.Point(212, 2479);
+			this.Label26.Location = new System.Drawing.Point(630, 2305);
 			this.Label26.Name = "Label26";
 			this.Label26.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_treat_items
 			//
-			this.pnl_treat_items.Location = new System.Drawing.Point(318, 2479);
+			this.pnl_treat_items.Location = new System.Drawing.Point(6, 18);
 			this.pnl_treat_items.Name = "pnl_treat_items";
 			this.pnl_treat_items.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_treat
 			//
-			this.pnl_treat.Location = new System.Drawing.Point(524, 2479);
+			this.pnl_treat.Location = new System.Drawing.Point(12, 2431);
 			this.pnl_treat.Name = "pnl_treat";
-			this.pnl_treat.Size = new System.Drawing.Size(200, 120);
+			this.pnl_treat.Size = new System.Drawing.Size(372, 79);
 			//
 			// btn_treat_last_do
 			//
-			this.btn_treat_last_do.Location = new System.Drawing.Point(12, 2605);
+			this.btn_treat_last_do.Location = new System.Drawing.Point(170, 18);
 			this.btn_treat_last_do.Name = "btn_treat_last_do";
 			this.btn_treat_last_do.Size = new System.Drawing.Size(88, 28);
 			this.btn_treat_last_do.TabIndex = 102;
@@ -878,7 +878,7 @@ namespace EvviZo
 			//
 			// btn_treat_undo
 			//
-			this.btn_treat_undo.Location = new System.Drawing.Point(106, 2605);
+			this.btn_treat_undo.Location = new System.Drawing.Point(262, 18);
 			this.btn_treat_undo.Name = "btn_treat_undo";
 			this.btn_treat_undo.Size = new System.Drawing.Size(88, 28);
 			this.btn_treat_undo.TabIndex = 103;
@@ -886,95 +886,98 @@ namespace EvviZo
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(200, 2605);
+			this.Label14.Location = new System.Drawing.Point(390, 2431);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_treat
 			//
-			this.tbx_treat.Location = new System.Drawing.Point(306, 2605);
+			this.tbx_treat.Location = new System.Drawing.Point(6, 50);
 			this.tbx_treat.Name = "tbx_treat";
 			this.tbx_treat.Size = new System.Drawing.Size(160, 23);
 			this.tbx_treat.TabIndex = 105;
 			//
 			// pnl_spec_editing_by_btn
 			//
-			this.pnl_spec_editing_by_btn.Location = new System.Drawing.Point(472, 2605);
+			this.pnl_spec_editing_by_btn.Location = new System.Drawing.Point(496, 2431);
 			this.pnl_spec_editing_by_btn.Name = "pnl_spec_editing_by_btn";
 			this.pnl_spec_editing_by_btn.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_spec_editing
 			//
-			this.lbl_spec_editing.Location = new System.Drawing.Point(678, 2605);
+			this.lbl_spec_editing.Location = new System.Drawing.Point(12, 2557);
 			this.lbl_spec_editing.Name = "lbl_spec_editing";
 			this.lbl_spec_editing.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbbx_dose_count
 			//
-			this.cbbx_dose_count.Location = new System.Drawing.Point(12, 2731);
+			this.cbbx_dose_count.Location = new System.Drawing.Point(6, 45);
 			this.cbbx_dose_count.Name = "cbbx_dose_count";
 			this.cbbx_dose_count.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_dose_count.TabIndex = 108;
 			//
 			// pnl_dose
 			//
-			this.pnl_dose.Location = new System.Drawing.Point(178, 2731);
+			this.pnl_dose.Location = new System.Drawing.Point(118, 2557);
 			this.pnl_dose.Name = "pnl_dose";
-			this.pnl_dose.Size = new System.Drawing.Size(200, 120);
+			this.pnl_dose.Size = new System.Drawing.Size(372, 74);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(384, 2731);
+			this.Label15.Location = new System.Drawing.Point(496, 2557);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label16
 			//
-			this.Label16.Location = new System.Drawing.Point(490, 2731);
+			this.Label16.Location = new System.Drawing.Point(602, 2557);
 			this.Label16.Name = "Label16";
 			this.Label16.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbbx_dose_days
 			//
-			this.cbbx_dose_days.Location = new System.Drawing.Point(596, 2731);
+			this.cbbx_dose_days.Location = new System.Drawing.Point(170, 45);
 			this.cbbx_dose_days.Name = "cbbx_dose_days";
 			this.cbbx_dose_days.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_dose_days.TabIndex = 112;
+			this.pnl_dose.Controls.Add(this.lbl_dose);
+			this.pnl_dose.Controls.Add(this.updown_dose_days);
+			this.pnl_dose.Controls.Add(this.updown_dose_count);
+			this.pnl_ps_caution.Controls.Add(this.lbl_ps_caution);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
+			this.pnl_spec_detail_simple.Controls.Add(this.c1fg_spec_detail_simple);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage3);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
+			this.pnl_treat.Controls.Add(this.pnl_treat_items);
+			this.pnl_treat.Controls.Add(this.btn_treat_last_do);
+			this.pnl_treat.Controls.Add(this.btn_treat_undo);
+			this.pnl_treat.Controls.Add(this.tbx_treat);
+			this.pnl_dose.Controls.Add(this.cbbx_dose_count);
+			this.pnl_dose.Controls.Add(this.cbbx_dose_days);
 			//
 			// DialogEkarteTreatAndPs
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 2863);
-			this.Controls.Add(this.cbbx_dose_days);
+			this.ClientSize = new System.Drawing.Size(820, 2643);
 			this.Controls.Add(this.Label16);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.pnl_dose);
-			this.Controls.Add(this.cbbx_dose_count);
 			this.Controls.Add(this.lbl_spec_editing);
 			this.Controls.Add(this.pnl_spec_editing_by_btn);
-			this.Controls.Add(this.tbx_treat);
 			this.Controls.Add(this.Label14);
-			this.Controls.Add(this.btn_treat_undo);
-			this.Controls.Add(this.btn_treat_last_do);
 			this.Controls.Add(this.pnl_treat);
-			this.Controls.Add(this.pnl_treat_items);
 			this.Controls.Add(this.Label26);
 			this.Controls.Add(this.lbl_DEBUG);
 			this.Controls.Add(this.btn_dummy);
 			this.Controls.Add(this.Label37);
 			this.Controls.Add(this.pnl_ekarte_account);
-			this.Controls.Add(this.c1fg_spec_detail_simple);
 			this.Controls.Add(this.Label23);
 			this.Controls.Add(this.cbbx_specselect);
 			this.Controls.Add(this.cbbx_specselect_edit_disp);
 			this.Controls.Add(this.pnl_spec_detail_simple);
 			this.Controls.Add(this.C1DockingTab1);
 			this.Controls.Add(this.pnl_ps_caution);
-			this.Controls.Add(this.lbl_ps_caution);
 			this.Controls.Add(this.Label13);
 			this.Controls.Add(this.btn_del_ps_set);
 			this.Controls.Add(this.Label12);
@@ -1043,13 +1046,10 @@ namespace EvviZo
 			this.Controls.Add(this.rbtn_admin_IV);
 			this.Controls.Add(this.rbtn_admin_PO);
 			this.Controls.Add(this.rbtn_admin_IM);
-			this.Controls.Add(this.updown_dose_count);
-			this.Controls.Add(this.updown_dose_days);
 			this.Controls.Add(this.pnl_admin_count);
 			this.Controls.Add(this.pnl_admin_method);
 			this.Controls.Add(this.tbx_amount1);
 			this.Controls.Add(this.tbx_name);
-			this.Controls.Add(this.lbl_dose);
 			this.Controls.Add(this.lbl_admin);
 			this.Controls.Add(this.lbl_amount);
 			this.Controls.Add(this.lbl_name);
@@ -1087,6 +1087,154 @@ namespace EvviZo
 			this.pnl_spec_editing_by_btn.ResumeLayout(false);
 			this.pnl_dose.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_detail_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_amount2_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void btn_admin_user_count_week_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_unit_user_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_User_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_admin_user_count_MouseUp(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void tbx_admin_user_count_MouseDown(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_count_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_count_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_RyoukinLs_SelChange(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set3_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set2_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set1_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_method_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_method_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_last_do_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_comment_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void C1DockingTab1_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
+		{
+		}
+
+		private void cbbx_specselect_edit_disp_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_specselect_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_spec_detail_simple_MouseDoubleClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void cbbx_dose_days_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_dose_days_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void tbx_name_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void tbx_amount1_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_amount1_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_prescription_list_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_prescription_list_SelChange(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medical_type_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_all_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarte_ShokaiPsTreat_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarte_ShokaiPsTreat_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using System.Data;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
@@ -216,6 +218,26 @@ namespace EvviZo
 			this.pnl_spec_item.ResumeLayout(false);
 			this.pnl_spec_set.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_yes_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_count_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void cbbx_count_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteTreatAndPs_AddSpec_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogEkarteTreatAndPs_AddSpec_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

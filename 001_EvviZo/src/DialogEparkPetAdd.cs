@@ -9,6 +9,9 @@ using System.Diagnostics;
 using System.Drawing;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
+using kk = global::g.kk;
+using FormMain = w.ac;
+using CommonUtil = w.e;
 
 namespace EvviZo
 {

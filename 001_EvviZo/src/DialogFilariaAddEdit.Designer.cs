@@ -8,6 +8,8 @@ using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using w;
 
+using clsPetOwnerInfo = w.x;
+
 namespace EvviZo
 {
 	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]

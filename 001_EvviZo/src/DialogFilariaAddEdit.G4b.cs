@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Collections.Generic;
@@ -582,6 +583,190 @@ namespace EvviZo
 			this.gbx_interval.ResumeLayout(false);
 			this.pnl_btns.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void lbl_jump_1year_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_6month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_1month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_2month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_4month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_5month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_7month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_8month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_6month_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_12month_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_pvnt_recmd_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_next_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_consult_date_Click(object sender, EventArgs e)
+		{
+			if (Information.IsDate(m_consult_date))
+			{
+				fila_date = Conversions.ToDate(m_consult_date).ToString("yyyy/MM/dd");
+				current_date = fila_date;
+			}
+		}
+
+		private void btn_edit_fila_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_next_date_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_next_date_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+			if (!StoreInput())
+			{
+				return;
+			}
+			m_is_registered = true;
+			Close();
+		}
+
+		private void cbbx_medicine_name_KeyDown(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_DropDownClosed(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_DropDown(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void DateChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_inject_CheckedChanged(object sender, EventArgs e)
+		{
+			is_inject = cbx_inject.Checked;
+		}
+
+		private void cbx_month_clicked(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+			if (!StoreInput())
+			{
+				return;
+			}
+			is_edited = true;
+			Close();
+		}
+
+		/// <summary>
+		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
+		/// </summary>
+		internal bool dmz;
+
+		/// <summary>
+		/// New heartworm prevention record for the pet on the given day.
+		/// </summary>
+		internal DialogFilariaAddEdit(w.x pet, string consult_date, bool list_mode) : this()
+		{
+			m_clspetown = pet;
+			m_consult_date = consult_date;
+			m_current_form_type = list_mode ? 2 : 0;
+			fila_date = Information.IsDate(consult_date) ? Conversions.ToDate(consult_date).ToString("yyyy/MM/dd") : DateAndTime.Today.ToString("yyyy/MM/dd");
+			current_date = fila_date;
+		}
+
+		/// <summary>
+		/// Edit of a saved prevention record: row is its row as FormConsultHistory reads it.
+		/// </summary>
+		internal DialogFilariaAddEdit(w.x pet, DataRow row, bool list_mode) : this()
+		{
+			m_clspetown = pet;
+			m_consult_date = "";
+			m_current_form_type = 1;
+			fila_id = Conversions.ToInteger(row[0]);
+		}
+
+		/// <summary>
+		/// Copies the entries into the public fields the karte writes from; false when the date or
+		/// the medicine is missing.
+		/// </summary>
+		private bool StoreInput()
+		{
+			if (!Information.IsDate(current_date) || cbbx_medicine_name.Text.Trim().Length == 0)
+			{
+				return false;
+			}
+			fila_date = Conversions.ToDate(current_date).ToString("yyyy/MM/dd");
+			fila_name = cbbx_medicine_name.Text.Trim();
+			fila_date_next = tbx_next_date.Text.Trim();
+			is_inject = cbx_inject.Checked;
+			monthlist.Clear();
+			foreach (CheckBox month in new CheckBox[] { cbx_month1, cbx_month2, cbx_month3, cbx_month4, cbx_month5, cbx_month6, cbx_month7, cbx_month8, cbx_month9, cbx_month10, cbx_month11, cbx_month12 })
+			{
+				monthlist.Add(month.Checked);
+			}
+			return true;
 		}
 	}
 }

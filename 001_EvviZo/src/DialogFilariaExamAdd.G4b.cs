@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using System.Data;
@@ -67,6 +68,22 @@ namespace EvviZo
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogFilariaExamAdd";
 			this.ResumeLayout(false);
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_fk_date_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogFilariaExamAdd_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using System.Collections.Generic;
@@ -145,13 +148,13 @@ namespace EvviZo
 			//
 			// lbl_finding_title
 			//
-			this.lbl_finding_title.Location = new System.Drawing.Point(496, 46);
+			this.lbl_finding_title.Location = new System.Drawing.Point(6, 18);
 			this.lbl_finding_title.Name = "lbl_finding_title";
 			this.lbl_finding_title.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_kensa_findings
 			//
-			this.tbx_kensa_findings.Location = new System.Drawing.Point(602, 46);
+			this.tbx_kensa_findings.Location = new System.Drawing.Point(496, 46);
 			this.tbx_kensa_findings.Name = "tbx_kensa_findings";
 			this.tbx_kensa_findings.Size = new System.Drawing.Size(160, 23);
 			this.tbx_kensa_findings.TabIndex = 12;
@@ -269,19 +272,19 @@ namespace EvviZo
 			//
 			this.gbx_typical.Location = new System.Drawing.Point(12, 368);
 			this.gbx_typical.Name = "gbx_typical";
-			this.gbx_typical.Size = new System.Drawing.Size(200, 120);
+			this.gbx_typical.Size = new System.Drawing.Size(372, 47);
 			this.gbx_typical.TabStop = false;
 			//
 			// cbbx_typical_category
 			//
-			this.cbbx_typical_category.Location = new System.Drawing.Point(218, 368);
+			this.cbbx_typical_category.Location = new System.Drawing.Point(6, 18);
 			this.cbbx_typical_category.Name = "cbbx_typical_category";
 			this.cbbx_typical_category.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_typical_category.TabIndex = 30;
 			//
 			// rbtn_user
 			//
-			this.rbtn_user.Location = new System.Drawing.Point(384, 368);
+			this.rbtn_user.Location = new System.Drawing.Point(390, 368);
 			this.rbtn_user.Name = "rbtn_user";
 			this.rbtn_user.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_user.TabIndex = 31;
@@ -289,7 +292,7 @@ namespace EvviZo
 			//
 			// rbtn_cat
 			//
-			this.rbtn_cat.Location = new System.Drawing.Point(510, 368);
+			this.rbtn_cat.Location = new System.Drawing.Point(516, 368);
 			this.rbtn_cat.Name = "rbtn_cat";
 			this.rbtn_cat.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_cat.TabIndex = 32;
@@ -297,7 +300,7 @@ namespace EvviZo
 			//
 			// rbtn_dog
 			//
-			this.rbtn_dog.Location = new System.Drawing.Point(636, 368);
+			this.rbtn_dog.Location = new System.Drawing.Point(642, 368);
 			this.rbtn_dog.Name = "rbtn_dog";
 			this.rbtn_dog.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_dog.TabIndex = 33;
@@ -305,7 +308,7 @@ namespace EvviZo
 			//
 			// btn_edit
 			//
-			this.btn_edit.Location = new System.Drawing.Point(12, 494);
+			this.btn_edit.Location = new System.Drawing.Point(12, 421);
 			this.btn_edit.Name = "btn_edit";
 			this.btn_edit.Size = new System.Drawing.Size(88, 28);
 			this.btn_edit.TabIndex = 34;
@@ -314,13 +317,13 @@ namespace EvviZo
 			//
 			// pnl_finding
 			//
-			this.pnl_finding.Location = new System.Drawing.Point(106, 494);
+			this.pnl_finding.Location = new System.Drawing.Point(106, 421);
 			this.pnl_finding.Name = "pnl_finding";
-			this.pnl_finding.Size = new System.Drawing.Size(200, 120);
+			this.pnl_finding.Size = new System.Drawing.Size(372, 44);
 			//
 			// cbx_finding14
 			//
-			this.cbx_finding14.Location = new System.Drawing.Point(312, 494);
+			this.cbx_finding14.Location = new System.Drawing.Point(484, 421);
 			this.cbx_finding14.Name = "cbx_finding14";
 			this.cbx_finding14.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding14.TabIndex = 36;
@@ -328,7 +331,7 @@ namespace EvviZo
 			//
 			// cbx_finding7
 			//
-			this.cbx_finding7.Location = new System.Drawing.Point(438, 494);
+			this.cbx_finding7.Location = new System.Drawing.Point(610, 421);
 			this.cbx_finding7.Name = "cbx_finding7";
 			this.cbx_finding7.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding7.TabIndex = 37;
@@ -336,7 +339,7 @@ namespace EvviZo
 			//
 			// cbx_finding13
 			//
-			this.cbx_finding13.Location = new System.Drawing.Point(564, 494);
+			this.cbx_finding13.Location = new System.Drawing.Point(12, 471);
 			this.cbx_finding13.Name = "cbx_finding13";
 			this.cbx_finding13.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding13.TabIndex = 38;
@@ -344,7 +347,7 @@ namespace EvviZo
 			//
 			// cbx_finding6
 			//
-			this.cbx_finding6.Location = new System.Drawing.Point(12, 620);
+			this.cbx_finding6.Location = new System.Drawing.Point(138, 471);
 			this.cbx_finding6.Name = "cbx_finding6";
 			this.cbx_finding6.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding6.TabIndex = 39;
@@ -352,7 +355,7 @@ namespace EvviZo
 			//
 			// cbx_finding12
 			//
-			this.cbx_finding12.Location = new System.Drawing.Point(138, 620);
+			this.cbx_finding12.Location = new System.Drawing.Point(264, 471);
 			this.cbx_finding12.Name = "cbx_finding12";
 			this.cbx_finding12.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding12.TabIndex = 40;
@@ -360,7 +363,7 @@ namespace EvviZo
 			//
 			// cbx_finding5
 			//
-			this.cbx_finding5.Location = new System.Drawing.Point(264, 620);
+			this.cbx_finding5.Location = new System.Drawing.Point(390, 471);
 			this.cbx_finding5.Name = "cbx_finding5";
 			this.cbx_finding5.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding5.TabIndex = 41;
@@ -368,7 +371,7 @@ namespace EvviZo
 			//
 			// cbx_finding11
 			//
-			this.cbx_finding11.Location = new System.Drawing.Point(390, 620);
+			this.cbx_finding11.Location = new System.Drawing.Point(516, 471);
 			this.cbx_finding11.Name = "cbx_finding11";
 			this.cbx_finding11.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding11.TabIndex = 42;
@@ -376,7 +379,7 @@ namespace EvviZo
 			//
 			// cbx_finding4
 			//
-			this.cbx_finding4.Location = new System.Drawing.Point(516, 620);
+			this.cbx_finding4.Location = new System.Drawing.Point(642, 471);
 			this.cbx_finding4.Name = "cbx_finding4";
 			this.cbx_finding4.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding4.TabIndex = 43;
@@ -384,7 +387,7 @@ namespace EvviZo
 			//
 			// cbx_finding10
 			//
-			this.cbx_finding10.Location = new System.Drawing.Point(642, 620);
+			this.cbx_finding10.Location = new System.Drawing.Point(12, 497);
 			this.cbx_finding10.Name = "cbx_finding10";
 			this.cbx_finding10.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding10.TabIndex = 44;
@@ -392,7 +395,7 @@ namespace EvviZo
 			//
 			// cbx_finding3
 			//
-			this.cbx_finding3.Location = new System.Drawing.Point(12, 646);
+			this.cbx_finding3.Location = new System.Drawing.Point(138, 497);
 			this.cbx_finding3.Name = "cbx_finding3";
 			this.cbx_finding3.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding3.TabIndex = 45;
@@ -400,7 +403,7 @@ namespace EvviZo
 			//
 			// cbx_finding9
 			//
-			this.cbx_finding9.Location = new System.Drawing.Point(138, 646);
+			this.cbx_finding9.Location = new System.Drawing.Point(264, 497);
 			this.cbx_finding9.Name = "cbx_finding9";
 			this.cbx_finding9.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding9.TabIndex = 46;
@@ -408,7 +411,7 @@ namespace EvviZo
 			//
 			// cbx_finding2
 			//
-			this.cbx_finding2.Location = new System.Drawing.Point(264, 646);
+			this.cbx_finding2.Location = new System.Drawing.Point(390, 497);
 			this.cbx_finding2.Name = "cbx_finding2";
 			this.cbx_finding2.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding2.TabIndex = 47;
@@ -416,7 +419,7 @@ namespace EvviZo
 			//
 			// cbx_finding8
 			//
-			this.cbx_finding8.Location = new System.Drawing.Point(390, 646);
+			this.cbx_finding8.Location = new System.Drawing.Point(516, 497);
 			this.cbx_finding8.Name = "cbx_finding8";
 			this.cbx_finding8.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding8.TabIndex = 48;
@@ -424,7 +427,7 @@ namespace EvviZo
 			//
 			// cbx_finding1
 			//
-			this.cbx_finding1.Location = new System.Drawing.Point(516, 646);
+			this.cbx_finding1.Location = new System.Drawing.Point(642, 497);
 			this.cbx_finding1.Name = "cbx_finding1";
 			this.cbx_finding1.Size = new System.Drawing.Size(120, 20);
 			this.cbx_finding1.TabIndex = 49;
@@ -432,22 +435,24 @@ namespace EvviZo
 			//
 			// Panel1
 			//
-			this.Panel1.Location = new System.Drawing.Point(12, 672);
+			this.Panel1.Location = new System.Drawing.Point(12, 523);
 			this.Panel1.Name = "Panel1";
 			this.Panel1.Size = new System.Drawing.Size(200, 120);
 			//
 			// cbbx_eval_disp
 			//
-			this.cbbx_eval_disp.Location = new System.Drawing.Point(218, 672);
+			this.cbbx_eval_disp.Location = new System.Drawing.Point(218, 523);
 			this.cbbx_eval_disp.Name = "cbbx_eval_disp";
 			this.cbbx_eval_disp.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_eval_disp.TabIndex = 51;
+			this.pnl_finding.Controls.Add(this.lbl_finding_title);
+			this.gbx_typical.Controls.Add(this.cbbx_typical_category);
 			//
 			// DialogKensaAddEdit
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 804);
+			this.ClientSize = new System.Drawing.Size(820, 655);
 			this.Controls.Add(this.cbbx_eval_disp);
 			this.Controls.Add(this.Panel1);
 			this.Controls.Add(this.cbx_finding1);
@@ -469,7 +474,6 @@ namespace EvviZo
 			this.Controls.Add(this.rbtn_dog);
 			this.Controls.Add(this.rbtn_cat);
 			this.Controls.Add(this.rbtn_user);
-			this.Controls.Add(this.cbbx_typical_category);
 			this.Controls.Add(this.gbx_typical);
 			this.Controls.Add(this.cbbx_eval);
 			this.Controls.Add(this.C1TextBox_kensa_time);
@@ -488,7 +492,6 @@ namespace EvviZo
 			this.Controls.Add(this.Label8);
 			this.Controls.Add(this.tbx_comment);
 			this.Controls.Add(this.tbx_kensa_findings);
-			this.Controls.Add(this.lbl_finding_title);
 			this.Controls.Add(this.tbx_eval);
 			this.Controls.Add(this.lbl_eval_title);
 			this.Controls.Add(this.Label1);
@@ -509,6 +512,70 @@ namespace EvviZo
 			this.pnl_finding.ResumeLayout(false);
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void Wg(object sender, EventArgs e)
+		{
+		}
+
+		private void W8(object sender, EventArgs e)
+		{
+		}
+
+		private void v(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+		}
+
+		private void We(object sender, EventArgs e)
+		{
+		}
+
+		private void E(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void Wh(object sender, EventArgs e)
+		{
+		}
+
+		private void WW(object sender, EventArgs e)
+		{
+		}
+
+		private void i(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void W7(object sender, EventArgs e)
+		{
+		}
+
+		private void l(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void __n5feceb66ffc86f38d952786c(object sender, EventArgs e)
+		{
+		}
+
+		private void WQ(object sender, EventArgs e)
+		{
+		}
+
+		private void Wb(object sender, EventArgs e)
+		{
+		}
+
+		private void WF(object sender, EventArgs e)
+		{
+		}
+
+		private void esp(object sender, EventArgs e)
+		{
+		}
+
+		private void Wv(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -208,5 +208,65 @@ namespace EvviZo
 			this.GroupBox2.ResumeLayout(false);
 			this.ResumeLayout(false);
 		}
+
+		private void rbtn_new_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_edit_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_edit_src_DropDownClosed(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_new_date_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_new_date_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void tbx_new_date_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_new_date_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_kn_datetime_CellChecked(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+		}
+
+		private void c1fg_kn_datetime_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_kn_datetime_MouseUp(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void c1fg_kn_datetime_MouseDown(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void btn_new_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_merge_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_new_date_today_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogKensaMerge_Shown(object sender, EventArgs e)
+		{
+		}
 	}
 }

@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -623,6 +624,128 @@ namespace EvviZo
 			this.pnl_postpone_info.ResumeLayout(false);
 			this.pnl_kyoken_info.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void cbbx_area_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void cbbx_area_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+			updateOnlyFlag = true;
+			exb = true;
+			Close();
+		}
+
+		private void btn_set_consult_date_Click(object sender, EventArgs e)
+		{
+			if (Information.IsDate(m_consult_date))
+			{
+				tbx_kyoken_reg_date.Text = Conversions.ToDate(m_consult_date).ToString((string)global::g.kk.ydn());
+			}
+		}
+
+		private void tbx_datetime_Enter(object sender, EventArgs e)
+		{
+			m_old_datetime = ((TextBox)sender).Text;
+		}
+
+		private void btn_kyoken_calendar_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_kyoken_no_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_postpone_reason_KeyPress(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void cbx_postpone_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_postpone_fiscal_year_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_additon_Click(object sender, EventArgs e)
+		{
+			isNewRegistration = true;
+			exb = true;
+			Close();
+		}
+
+		private void cbx_postpone_kyoken_no_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_product_name_default_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_manufacturer_default_Click(object sender, EventArgs e)
+		{
+		}
+
+		/// <summary>
+		/// Set once the dialog has saved a rabies record; the karte then reloads the pet's records.
+		/// </summary>
+		internal bool exb;
+
+		/// <summary>
+		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
+		/// </summary>
+		internal bool exx;
+
+		/// <summary>
+		/// New rabies vaccination record for the pet on the given day.
+		/// </summary>
+		internal DialogKyokenAddEdit(int pet_id, string consult_date)
+		{
+			Init();
+			targetPetID = Conversions.ToString(pet_id);
+			m_consult_date = consult_date;
+			editMode = 0;
+		}
+
+		/// <summary>
+		/// Edit of a saved rabies record: row is its row as FormConsultHistory reads it.
+		/// </summary>
+		internal DialogKyokenAddEdit(w.x pet, DataRow row)
+		{
+			Init();
+			targetPetID = Conversions.ToString(pet.w);
+			targetKyokenDataRow = row;
+			m_consult_date = "";
+			editMode = 1;
+		}
+
+		private void Init()
+		{
+			dtb_kyoken_history = new DataTable();
+			dtb_kyoken_prefectures = new DataTable();
+			dtb_kyoken_except_products_reason = new DataTable();
+			m_old_datetime = "";
+			InitializeComponent();
+			Load += DialogKyokenAddEdit_Load;
+		}
+
+		private void DialogKyokenAddEdit_Load(object sender, EventArgs e)
+		{
+			GetCboItems();
+			btn_add.Visible = editMode == 0;
+			btn_edit.Visible = editMode == 1;
+			btn_set_consult_date.Enabled = Information.IsDate(m_consult_date);
+			if (editMode == 0 && Information.IsDate(m_consult_date))
+			{
+				tbx_kyoken_reg_date.Text = Conversions.ToDate(m_consult_date).ToString((string)global::g.kk.ydn());
+			}
 		}
 	}
 }

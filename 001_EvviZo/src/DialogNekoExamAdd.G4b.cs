@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using System.Data;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
@@ -302,6 +304,22 @@ namespace EvviZo
 			this.Panel1.ResumeLayout(false);
 			this.Panel2.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_consult_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogNekoExamAdd_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using Calender;
@@ -352,6 +353,225 @@ namespace EvviZo
 			this.Panel1.ResumeLayout(false);
 			this.Panel2.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void tbx_next_date_Leave(object sender, EventArgs e)
+		{
+			if (tbx_next_date.Text.Trim().Length == 0)
+			{
+				return;
+			}
+			if (!Information.IsDate(tbx_next_date.Text))
+			{
+				tbx_next_date.Text = m_prev_text;
+				return;
+			}
+			tbx_next_date.Text = Conversions.ToDate(tbx_next_date.Text).ToString("yyyy/MM/dd");
+		}
+
+		private void tbx_next_date_Enter(object sender, EventArgs e)
+		{
+			m_prev_text = tbx_next_date.Text;
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+			if (!StoreInput())
+			{
+				return;
+			}
+			is_registered = true;
+			Close();
+		}
+
+		private void cbbx_medicine_name_KeyDown(object sender, KeyEventArgs e)
+		{
+			if (e.KeyCode == Keys.Enter)
+			{
+				SelectNextControl(cbbx_medicine_name, true, true, true, true);
+			}
+		}
+
+		private void cbbx_medicine_name_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_DropDownClosed(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_DropDown(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_medicine_name_Leave(object sender, EventArgs e)
+		{
+			cbbx_medicine_name.Text = cbbx_medicine_name.Text.Trim();
+		}
+
+		private void cbbx_medicine_name_Enter(object sender, EventArgs e)
+		{
+			m_prev_text = cbbx_medicine_name.Text;
+		}
+
+		private void pkscal_DateChanged(object sender, EventArgs e)
+		{
+			lbl_date.Text = pkscal.SelectedDay;
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+			if (!StoreInput())
+			{
+				return;
+			}
+			is_edited = true;
+			Close();
+		}
+
+		private void lbl_jump_1year_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(12);
+		}
+
+		private void lbl_jump_6month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(6);
+		}
+
+		private void lbl_jump_3month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(3);
+		}
+
+		private void lbl_jump_1month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(1);
+		}
+
+		private void lbl_jump_2month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(2);
+		}
+
+		private void lbl_jump_4month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(4);
+		}
+
+		private void lbl_jump_5month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(5);
+		}
+
+		private void lbl_jump_8month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(8);
+		}
+
+		private void lbl_jump_10month_Click(object sender, EventArgs e)
+		{
+			JumpNextDate(10);
+		}
+
+		private void set_consult_date_Click(object sender, EventArgs e)
+		{
+			if (Information.IsDate(m_consult_date))
+			{
+				lbl_date.Text = Conversions.ToDate(m_consult_date).ToString("yyyy/MM/dd");
+			}
+		}
+
+		/// <summary>
+		/// New flea record for the pet on the given day (the karte's consultation day).
+		/// </summary>
+		internal DialogNomiAddEdit(w.x pet, string consult_date, bool list_mode)
+		{
+			Init(pet, list_mode);
+			m_consult_date = consult_date;
+			if (Information.IsDate(consult_date))
+			{
+				nomi_date = Conversions.ToDate(consult_date).ToString("yyyy/MM/dd");
+			}
+			else
+			{
+				nomi_date = DateAndTime.Today.ToString("yyyy/MM/dd");
+			}
+			m_mode = 0;
+		}
+
+		/// <summary>
+		/// Edit of a saved flea record: row is its TBL_NOMI row, as FormConsultHistory reads it.
+		/// </summary>
+		internal DialogNomiAddEdit(w.x pet, DataRow row, bool list_mode)
+		{
+			Init(pet, list_mode);
+			m_table = row.Table;
+			m_index = row.Table.Rows.IndexOf(row);
+			nomi_id = Conversions.ToInteger(row[0]);
+			m_consult_date = "";
+			m_mode = 1;
+		}
+
+		private void Init(w.x pet, bool list_mode)
+		{
+			m_id_map = new Dictionary<int, int>();
+			is_registered = false;
+			is_edited = false;
+			nomi_date = "";
+			nomi_name = "";
+			nomi_date_next = "";
+			m_prev_text = "";
+			m_flag = list_mode;
+			InitializeComponent();
+			m_combo_helper = pet;
+			Load += DialogNomiAddEdit_Load;
+		}
+
+		private void DialogNomiAddEdit_Load(object sender, EventArgs e)
+		{
+			btn_add.Visible = m_mode == 0;
+			btn_edit.Visible = m_mode == 1;
+			lbl_date.Text = nomi_date;
+			cbbx_medicine_name.Text = nomi_name;
+			tbx_next_date.Text = nomi_date_next;
+			btn_set_consult_date.Enabled = Information.IsDate(m_consult_date);
+		}
+
+		/// <summary>
+		/// The next date is the flea date plus the given months.
+		/// </summary>
+		private void JumpNextDate(int months)
+		{
+			if (!Information.IsDate(lbl_date.Text))
+			{
+				return;
+			}
+			tbx_next_date.Text = Conversions.ToDate(lbl_date.Text).AddMonths(months).ToString("yyyy/MM/dd");
+		}
+
+		/// <summary>
+		/// Copies the entries into the public fields the karte writes from; false when the date
+		/// or the medicine is missing.
+		/// </summary>
+		private bool StoreInput()
+		{
+			if (!Information.IsDate(lbl_date.Text) || cbbx_medicine_name.Text.Trim().Length == 0)
+			{
+				return false;
+			}
+			if (tbx_next_date.Text.Trim().Length != 0 && !Information.IsDate(tbx_next_date.Text))
+			{
+				return false;
+			}
+			nomi_date = lbl_date.Text;
+			nomi_name = cbbx_medicine_name.Text.Trim();
+			nomi_date_next = tbx_next_date.Text.Trim();
+			return true;
 		}
 	}
 }

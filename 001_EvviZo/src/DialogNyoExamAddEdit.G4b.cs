@@ -1,3 +1,7 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 
@@ -92,6 +96,22 @@ namespace EvviZo
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogNyoExamAddEdit";
 			this.ResumeLayout(false);
+		}
+
+		private void WI(object sender, EventArgs e)
+		{
+		}
+
+		private void WZ(object sender, EventArgs e)
+		{
+		}
+
+		private void Wo(object sender, EventArgs e)
+		{
+		}
+
+		private void Wp(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic;
 using System;
 using System.ComponentModel;
 using System.Diagnostics;
@@ -74,6 +77,14 @@ namespace EvviZo
 			this.Name = "DialogPdfAddEdit";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPdfAddEdit_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic;
 using C1.C1Report;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
@@ -100,33 +101,33 @@ namespace EvviZo
 			//
 			// gbx_msg
 			//
-			this.gbx_msg.Location = new System.Drawing.Point(500, 12);
+			this.gbx_msg.Location = new System.Drawing.Point(12, 138);
 			this.gbx_msg.Name = "gbx_msg";
-			this.gbx_msg.Size = new System.Drawing.Size(200, 120);
+			this.gbx_msg.Size = new System.Drawing.Size(372, 44);
 			this.gbx_msg.TabStop = false;
 			//
 			// lbl_msg
 			//
-			this.lbl_msg.Location = new System.Drawing.Point(12, 138);
+			this.lbl_msg.Location = new System.Drawing.Point(6, 18);
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_prt_setting
 			//
-			this.gbx_prt_setting.Location = new System.Drawing.Point(118, 138);
+			this.gbx_prt_setting.Location = new System.Drawing.Point(6, 18);
 			this.gbx_prt_setting.Name = "gbx_prt_setting";
-			this.gbx_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.gbx_prt_setting.Size = new System.Drawing.Size(372, 52);
 			this.gbx_prt_setting.TabStop = false;
 			//
 			// lbl_land
 			//
-			this.lbl_land.Location = new System.Drawing.Point(324, 138);
+			this.lbl_land.Location = new System.Drawing.Point(390, 138);
 			this.lbl_land.Name = "lbl_land";
 			this.lbl_land.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_prt_setting
 			//
-			this.btn_prt_setting.Location = new System.Drawing.Point(430, 138);
+			this.btn_prt_setting.Location = new System.Drawing.Point(6, 18);
 			this.btn_prt_setting.Name = "btn_prt_setting";
 			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
 			this.btn_prt_setting.TabIndex = 8;
@@ -134,50 +135,50 @@ namespace EvviZo
 			//
 			// lbl_paper_name
 			//
-			this.lbl_paper_name.Location = new System.Drawing.Point(524, 138);
+			this.lbl_paper_name.Location = new System.Drawing.Point(496, 138);
 			this.lbl_paper_name.Name = "lbl_paper_name";
 			this.lbl_paper_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_prt_name
 			//
-			this.lbl_prt_name.Location = new System.Drawing.Point(630, 138);
+			this.lbl_prt_name.Location = new System.Drawing.Point(602, 138);
 			this.lbl_prt_name.Name = "lbl_prt_name";
 			this.lbl_prt_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(12, 264);
+			this.Label13.Location = new System.Drawing.Point(12, 188);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(118, 264);
+			this.Label14.Location = new System.Drawing.Point(118, 188);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(224, 264);
+			this.Label15.Location = new System.Drawing.Point(224, 188);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_msg_prtset_load
 			//
-			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(330, 264);
+			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(110, 18);
 			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
 			this.lbl_msg_prtset_load.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_typical
 			//
-			this.gbx_typical.Location = new System.Drawing.Point(436, 264);
+			this.gbx_typical.Location = new System.Drawing.Point(330, 188);
 			this.gbx_typical.Name = "gbx_typical";
 			this.gbx_typical.Size = new System.Drawing.Size(200, 120);
 			this.gbx_typical.TabStop = false;
 			//
 			// rbtn_typical3
 			//
-			this.rbtn_typical3.Location = new System.Drawing.Point(642, 264);
+			this.rbtn_typical3.Location = new System.Drawing.Point(536, 188);
 			this.rbtn_typical3.Name = "rbtn_typical3";
 			this.rbtn_typical3.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_typical3.TabIndex = 16;
@@ -185,7 +186,7 @@ namespace EvviZo
 			//
 			// rbtn_typical2
 			//
-			this.rbtn_typical2.Location = new System.Drawing.Point(12, 390);
+			this.rbtn_typical2.Location = new System.Drawing.Point(662, 188);
 			this.rbtn_typical2.Name = "rbtn_typical2";
 			this.rbtn_typical2.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_typical2.TabIndex = 17;
@@ -193,7 +194,7 @@ namespace EvviZo
 			//
 			// rbtn_typical1
 			//
-			this.rbtn_typical1.Location = new System.Drawing.Point(138, 390);
+			this.rbtn_typical1.Location = new System.Drawing.Point(12, 314);
 			this.rbtn_typical1.Name = "rbtn_typical1";
 			this.rbtn_typical1.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_typical1.TabIndex = 18;
@@ -201,38 +202,38 @@ namespace EvviZo
 			//
 			// pnl_blood_list_prtset
 			//
-			this.pnl_blood_list_prtset.Location = new System.Drawing.Point(264, 390);
+			this.pnl_blood_list_prtset.Location = new System.Drawing.Point(138, 314);
 			this.pnl_blood_list_prtset.Name = "pnl_blood_list_prtset";
 			this.pnl_blood_list_prtset.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_prt_setting
 			//
-			this.pnl_prt_setting.Location = new System.Drawing.Point(470, 390);
+			this.pnl_prt_setting.Location = new System.Drawing.Point(98, 18);
 			this.pnl_prt_setting.Name = "pnl_prt_setting";
-			this.pnl_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.pnl_prt_setting.Size = new System.Drawing.Size(372, 47);
 			//
 			// Label1
 			//
-			this.Label1.Location = new System.Drawing.Point(676, 390);
+			this.Label1.Location = new System.Drawing.Point(344, 314);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_blood_graph_prtset
 			//
-			this.pnl_blood_graph_prtset.Location = new System.Drawing.Point(12, 516);
+			this.pnl_blood_graph_prtset.Location = new System.Drawing.Point(450, 314);
 			this.pnl_blood_graph_prtset.Name = "pnl_blood_graph_prtset";
 			this.pnl_blood_graph_prtset.Size = new System.Drawing.Size(200, 120);
 			//
 			// gbx_attending
 			//
-			this.gbx_attending.Location = new System.Drawing.Point(218, 516);
+			this.gbx_attending.Location = new System.Drawing.Point(12, 440);
 			this.gbx_attending.Name = "gbx_attending";
-			this.gbx_attending.Size = new System.Drawing.Size(200, 120);
+			this.gbx_attending.Size = new System.Drawing.Size(372, 47);
 			this.gbx_attending.TabStop = false;
 			//
 			// cbx_job_title
 			//
-			this.cbx_job_title.Location = new System.Drawing.Point(424, 516);
+			this.cbx_job_title.Location = new System.Drawing.Point(390, 440);
 			this.cbx_job_title.Name = "cbx_job_title";
 			this.cbx_job_title.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title.TabIndex = 24;
@@ -240,7 +241,7 @@ namespace EvviZo
 			//
 			// rbtn_attending
 			//
-			this.rbtn_attending.Location = new System.Drawing.Point(550, 516);
+			this.rbtn_attending.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_attending.Name = "rbtn_attending";
 			this.rbtn_attending.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending.TabIndex = 25;
@@ -248,7 +249,7 @@ namespace EvviZo
 			//
 			// rbtn_director
 			//
-			this.rbtn_director.Location = new System.Drawing.Point(676, 516);
+			this.rbtn_director.Location = new System.Drawing.Point(516, 440);
 			this.rbtn_director.Name = "rbtn_director";
 			this.rbtn_director.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director.TabIndex = 26;
@@ -256,14 +257,14 @@ namespace EvviZo
 			//
 			// cbbx_attending
 			//
-			this.cbbx_attending.Location = new System.Drawing.Point(12, 642);
+			this.cbbx_attending.Location = new System.Drawing.Point(130, 18);
 			this.cbbx_attending.Name = "cbbx_attending";
 			this.cbbx_attending.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_attending.TabIndex = 27;
 			//
 			// cbx_print_dupe
 			//
-			this.cbx_print_dupe.Location = new System.Drawing.Point(178, 642);
+			this.cbx_print_dupe.Location = new System.Drawing.Point(642, 440);
 			this.cbx_print_dupe.Name = "cbx_print_dupe";
 			this.cbx_print_dupe.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe.TabIndex = 28;
@@ -271,56 +272,56 @@ namespace EvviZo
 			//
 			// pnl_print_format
 			//
-			this.pnl_print_format.Location = new System.Drawing.Point(304, 642);
+			this.pnl_print_format.Location = new System.Drawing.Point(12, 493);
 			this.pnl_print_format.Name = "pnl_print_format";
 			this.pnl_print_format.Size = new System.Drawing.Size(200, 120);
 			//
 			// gbx_kn_format
 			//
-			this.gbx_kn_format.Location = new System.Drawing.Point(510, 642);
+			this.gbx_kn_format.Location = new System.Drawing.Point(218, 493);
 			this.gbx_kn_format.Name = "gbx_kn_format";
 			this.gbx_kn_format.Size = new System.Drawing.Size(200, 120);
 			this.gbx_kn_format.TabStop = false;
 			//
 			// cbbx_kensa_format
 			//
-			this.cbbx_kensa_format.Location = new System.Drawing.Point(12, 768);
+			this.cbbx_kensa_format.Location = new System.Drawing.Point(424, 493);
 			this.cbbx_kensa_format.Name = "cbbx_kensa_format";
 			this.cbbx_kensa_format.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_kensa_format.TabIndex = 31;
+			this.gbx_msg.Controls.Add(this.lbl_msg);
+			this.pnl_prt_setting.Controls.Add(this.gbx_prt_setting);
+			this.gbx_prt_setting.Controls.Add(this.btn_prt_setting);
+			this.gbx_msg.Controls.Add(this.lbl_msg_prtset_load);
+			this.gbx_prt_setting.Controls.Add(this.pnl_prt_setting);
+			this.gbx_attending.Controls.Add(this.rbtn_attending);
+			this.gbx_attending.Controls.Add(this.cbbx_attending);
 			//
 			// DialogPrintSettingBloodCerti
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 803);
+			this.ClientSize = new System.Drawing.Size(820, 625);
 			this.Controls.Add(this.cbbx_kensa_format);
 			this.Controls.Add(this.gbx_kn_format);
 			this.Controls.Add(this.pnl_print_format);
 			this.Controls.Add(this.cbx_print_dupe);
-			this.Controls.Add(this.cbbx_attending);
 			this.Controls.Add(this.rbtn_director);
-			this.Controls.Add(this.rbtn_attending);
 			this.Controls.Add(this.cbx_job_title);
 			this.Controls.Add(this.gbx_attending);
 			this.Controls.Add(this.pnl_blood_graph_prtset);
 			this.Controls.Add(this.Label1);
-			this.Controls.Add(this.pnl_prt_setting);
 			this.Controls.Add(this.pnl_blood_list_prtset);
 			this.Controls.Add(this.rbtn_typical1);
 			this.Controls.Add(this.rbtn_typical2);
 			this.Controls.Add(this.rbtn_typical3);
 			this.Controls.Add(this.gbx_typical);
-			this.Controls.Add(this.lbl_msg_prtset_load);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.Label14);
 			this.Controls.Add(this.Label13);
 			this.Controls.Add(this.lbl_prt_name);
 			this.Controls.Add(this.lbl_paper_name);
-			this.Controls.Add(this.btn_prt_setting);
 			this.Controls.Add(this.lbl_land);
-			this.Controls.Add(this.gbx_prt_setting);
-			this.Controls.Add(this.lbl_msg);
 			this.Controls.Add(this.gbx_msg);
 			this.Controls.Add(this.btn_preview);
 			this.Controls.Add(this.btn_print);
@@ -342,6 +343,38 @@ namespace EvviZo
 			this.pnl_print_format.ResumeLayout(false);
 			this.gbx_kn_format.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_print_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_preview_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_prt_setting_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_job_title_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void Timer1_Tick(object sender, EventArgs e)
+		{
+		}
+
+		private void m_frmpreview_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPrintSettingBloodCerti_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPrintSettingBloodCerti_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

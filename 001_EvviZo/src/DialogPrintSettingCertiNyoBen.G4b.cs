@@ -139,13 +139,13 @@ namespace EvviZo
 			//
 			// lbl_msg_nybk
 			//
-			this.lbl_msg_nybk.Location = new System.Drawing.Point(218, 264);
+			this.lbl_msg_nybk.Location = new System.Drawing.Point(6, 18);
 			this.lbl_msg_nybk.Name = "lbl_msg_nybk";
 			this.lbl_msg_nybk.Size = new System.Drawing.Size(100, 20);
 			//
 			// rbtn_one
 			//
-			this.rbtn_one.Location = new System.Drawing.Point(324, 264);
+			this.rbtn_one.Location = new System.Drawing.Point(218, 264);
 			this.rbtn_one.Name = "rbtn_one";
 			this.rbtn_one.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_one.TabIndex = 12;
@@ -153,7 +153,7 @@ namespace EvviZo
 			//
 			// rbtn_combine
 			//
-			this.rbtn_combine.Location = new System.Drawing.Point(450, 264);
+			this.rbtn_combine.Location = new System.Drawing.Point(344, 264);
 			this.rbtn_combine.Name = "rbtn_combine";
 			this.rbtn_combine.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_combine.TabIndex = 13;
@@ -161,33 +161,33 @@ namespace EvviZo
 			//
 			// gbx_msg
 			//
-			this.gbx_msg.Location = new System.Drawing.Point(576, 264);
+			this.gbx_msg.Location = new System.Drawing.Point(12, 390);
 			this.gbx_msg.Name = "gbx_msg";
-			this.gbx_msg.Size = new System.Drawing.Size(200, 120);
+			this.gbx_msg.Size = new System.Drawing.Size(372, 44);
 			this.gbx_msg.TabStop = false;
 			//
 			// lbl_msg
 			//
-			this.lbl_msg.Location = new System.Drawing.Point(12, 390);
+			this.lbl_msg.Location = new System.Drawing.Point(110, 18);
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_prt_setting
 			//
-			this.gbx_prt_setting.Location = new System.Drawing.Point(118, 390);
+			this.gbx_prt_setting.Location = new System.Drawing.Point(390, 390);
 			this.gbx_prt_setting.Name = "gbx_prt_setting";
-			this.gbx_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.gbx_prt_setting.Size = new System.Drawing.Size(372, 52);
 			this.gbx_prt_setting.TabStop = false;
 			//
 			// lbl_land
 			//
-			this.lbl_land.Location = new System.Drawing.Point(324, 390);
+			this.lbl_land.Location = new System.Drawing.Point(12, 448);
 			this.lbl_land.Name = "lbl_land";
 			this.lbl_land.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_prt_setting
 			//
-			this.btn_prt_setting.Location = new System.Drawing.Point(430, 390);
+			this.btn_prt_setting.Location = new System.Drawing.Point(6, 18);
 			this.btn_prt_setting.Name = "btn_prt_setting";
 			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
 			this.btn_prt_setting.TabIndex = 18;
@@ -195,59 +195,59 @@ namespace EvviZo
 			//
 			// lbl_paper_name
 			//
-			this.lbl_paper_name.Location = new System.Drawing.Point(524, 390);
+			this.lbl_paper_name.Location = new System.Drawing.Point(118, 448);
 			this.lbl_paper_name.Name = "lbl_paper_name";
 			this.lbl_paper_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_prt_name
 			//
-			this.lbl_prt_name.Location = new System.Drawing.Point(630, 390);
+			this.lbl_prt_name.Location = new System.Drawing.Point(224, 448);
 			this.lbl_prt_name.Name = "lbl_prt_name";
 			this.lbl_prt_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(12, 516);
+			this.Label13.Location = new System.Drawing.Point(330, 448);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(118, 516);
+			this.Label14.Location = new System.Drawing.Point(436, 448);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(224, 516);
+			this.Label15.Location = new System.Drawing.Point(542, 448);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_msg_prtset_load
 			//
-			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(330, 516);
+			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(214, 18);
 			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
 			this.lbl_msg_prtset_load.Size = new System.Drawing.Size(100, 20);
+			this.gbx_msg.Controls.Add(this.lbl_msg_nybk);
+			this.gbx_msg.Controls.Add(this.lbl_msg);
+			this.gbx_prt_setting.Controls.Add(this.btn_prt_setting);
+			this.gbx_msg.Controls.Add(this.lbl_msg_prtset_load);
 			//
 			// DialogPrintSettingCertiNyoBen
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 548);
-			this.Controls.Add(this.lbl_msg_prtset_load);
+			this.ClientSize = new System.Drawing.Size(820, 480);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.Label14);
 			this.Controls.Add(this.Label13);
 			this.Controls.Add(this.lbl_prt_name);
 			this.Controls.Add(this.lbl_paper_name);
-			this.Controls.Add(this.btn_prt_setting);
 			this.Controls.Add(this.lbl_land);
 			this.Controls.Add(this.gbx_prt_setting);
-			this.Controls.Add(this.lbl_msg);
 			this.Controls.Add(this.gbx_msg);
 			this.Controls.Add(this.rbtn_combine);
 			this.Controls.Add(this.rbtn_one);
-			this.Controls.Add(this.lbl_msg_nybk);
 			this.Controls.Add(this.gbx_combine_nybk);
 			this.Controls.Add(this.btn_preview);
 			this.Controls.Add(this.cbx_print_dupe);
@@ -270,6 +270,38 @@ namespace EvviZo
 			this.gbx_msg.ResumeLayout(false);
 			this.gbx_prt_setting.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void m_frmpreview_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void rbntpetNYBenchange(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_birth_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_print_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_prt_setting_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void Timer1_Tick(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPrintSettingCertiNyoBen_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPrintSettingCertiNyoBen_Shown(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using System.Data;
 using System;
 using System.Windows.Forms;
 using System.Diagnostics;
@@ -80,6 +82,30 @@ namespace EvviZo
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogPrintSettingKarte";
 			this.ResumeLayout(false);
+		}
+
+		private void btn_prt_setting_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void Timer1_Tick(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPrintSettingKarte_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPrintSettingKarte_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void m_frmpreview_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_format_SelectedIndexChanged(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,7 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic;
 using System;
 using C1.Win.C1FlexGrid;
 using System.Windows.Forms;
@@ -89,6 +93,14 @@ namespace EvviZo
 			this.Name = "DialogPsSetName";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogPsSetName_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -8,6 +8,9 @@ using System.Drawing;
 using System.IO;
 using System.Windows.Forms;
 using System.Runtime.CompilerServices;
+using Resources = EvviZo.My.Resources.Resources;
+using Utility = w.e;
+using AppCommon = w.ac;
 namespace EvviZo
 {
 	[DesignerGenerated()]

@@ -1,3 +1,5 @@
+using System.Collections.Generic;
+using System.Data;
 using System;
 using System.Windows.Forms;
 using System.ComponentModel;
@@ -96,21 +98,21 @@ namespace EvviZo
 			//
 			// tbx_range_end
 			//
-			this.tbx_range_end.Location = new System.Drawing.Point(306, 138);
+			this.tbx_range_end.Location = new System.Drawing.Point(6, 18);
 			this.tbx_range_end.Name = "tbx_range_end";
 			this.tbx_range_end.Size = new System.Drawing.Size(160, 23);
 			this.tbx_range_end.TabIndex = 7;
 			//
 			// tbx_range_begin
 			//
-			this.tbx_range_begin.Location = new System.Drawing.Point(472, 138);
+			this.tbx_range_begin.Location = new System.Drawing.Point(170, 18);
 			this.tbx_range_begin.Name = "tbx_range_begin";
 			this.tbx_range_begin.Size = new System.Drawing.Size(160, 23);
 			this.tbx_range_begin.TabIndex = 8;
 			//
 			// rbtn_range
 			//
-			this.rbtn_range.Location = new System.Drawing.Point(638, 138);
+			this.rbtn_range.Location = new System.Drawing.Point(6, 45);
 			this.rbtn_range.Name = "rbtn_range";
 			this.rbtn_range.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_range.TabIndex = 9;
@@ -118,7 +120,7 @@ namespace EvviZo
 			//
 			// rbtn_target_date
 			//
-			this.rbtn_target_date.Location = new System.Drawing.Point(12, 172);
+			this.rbtn_target_date.Location = new System.Drawing.Point(306, 138);
 			this.rbtn_target_date.Name = "rbtn_target_date";
 			this.rbtn_target_date.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_target_date.TabIndex = 10;
@@ -126,7 +128,7 @@ namespace EvviZo
 			//
 			// rbtn_all
 			//
-			this.rbtn_all.Location = new System.Drawing.Point(138, 172);
+			this.rbtn_all.Location = new System.Drawing.Point(432, 138);
 			this.rbtn_all.Name = "rbtn_all";
 			this.rbtn_all.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_all.TabIndex = 11;
@@ -134,7 +136,7 @@ namespace EvviZo
 			//
 			// rbtn_type_MR
 			//
-			this.rbtn_type_MR.Location = new System.Drawing.Point(264, 172);
+			this.rbtn_type_MR.Location = new System.Drawing.Point(558, 138);
 			this.rbtn_type_MR.Name = "rbtn_type_MR";
 			this.rbtn_type_MR.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_type_MR.TabIndex = 12;
@@ -142,7 +144,7 @@ namespace EvviZo
 			//
 			// rbtn_type_CT
 			//
-			this.rbtn_type_CT.Location = new System.Drawing.Point(390, 172);
+			this.rbtn_type_CT.Location = new System.Drawing.Point(12, 172);
 			this.rbtn_type_CT.Name = "rbtn_type_CT";
 			this.rbtn_type_CT.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_type_CT.TabIndex = 13;
@@ -150,7 +152,7 @@ namespace EvviZo
 			//
 			// rbtn_type_all
 			//
-			this.rbtn_type_all.Location = new System.Drawing.Point(516, 172);
+			this.rbtn_type_all.Location = new System.Drawing.Point(138, 172);
 			this.rbtn_type_all.Name = "rbtn_type_all";
 			this.rbtn_type_all.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_type_all.TabIndex = 14;
@@ -158,7 +160,7 @@ namespace EvviZo
 			//
 			// btn_calendar_end
 			//
-			this.btn_calendar_end.Location = new System.Drawing.Point(642, 172);
+			this.btn_calendar_end.Location = new System.Drawing.Point(264, 172);
 			this.btn_calendar_end.Name = "btn_calendar_end";
 			this.btn_calendar_end.Size = new System.Drawing.Size(88, 28);
 			this.btn_calendar_end.TabIndex = 15;
@@ -166,46 +168,49 @@ namespace EvviZo
 			//
 			// tbx_target_date
 			//
-			this.tbx_target_date.Location = new System.Drawing.Point(12, 206);
+			this.tbx_target_date.Location = new System.Drawing.Point(358, 172);
 			this.tbx_target_date.Name = "tbx_target_date";
 			this.tbx_target_date.Size = new System.Drawing.Size(160, 23);
 			this.tbx_target_date.TabIndex = 16;
 			//
 			// pnl_range
 			//
-			this.pnl_range.Location = new System.Drawing.Point(178, 206);
+			this.pnl_range.Location = new System.Drawing.Point(12, 206);
 			this.pnl_range.Name = "pnl_range";
-			this.pnl_range.Size = new System.Drawing.Size(200, 120);
+			this.pnl_range.Size = new System.Drawing.Size(372, 71);
 			//
 			// lbl_warn_range
 			//
-			this.lbl_warn_range.Location = new System.Drawing.Point(384, 206);
+			this.lbl_warn_range.Location = new System.Drawing.Point(390, 206);
 			this.lbl_warn_range.Name = "lbl_warn_range";
 			this.lbl_warn_range.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_warn_target
 			//
-			this.lbl_warn_target.Location = new System.Drawing.Point(490, 206);
+			this.lbl_warn_target.Location = new System.Drawing.Point(496, 206);
 			this.lbl_warn_target.Name = "lbl_warn_target";
 			this.lbl_warn_target.Size = new System.Drawing.Size(100, 20);
 			//
 			// Panel1
 			//
-			this.Panel1.Location = new System.Drawing.Point(596, 206);
+			this.Panel1.Location = new System.Drawing.Point(12, 283);
 			this.Panel1.Name = "Panel1";
 			this.Panel1.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_disp_date
 			//
-			this.lbl_disp_date.Location = new System.Drawing.Point(12, 332);
+			this.lbl_disp_date.Location = new System.Drawing.Point(218, 283);
 			this.lbl_disp_date.Name = "lbl_disp_date";
 			this.lbl_disp_date.Size = new System.Drawing.Size(100, 20);
+			this.pnl_range.Controls.Add(this.tbx_range_end);
+			this.pnl_range.Controls.Add(this.tbx_range_begin);
+			this.pnl_range.Controls.Add(this.rbtn_range);
 			//
 			// DialogSysCoordVFile
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 364);
+			this.ClientSize = new System.Drawing.Size(820, 415);
 			this.Controls.Add(this.lbl_disp_date);
 			this.Controls.Add(this.Panel1);
 			this.Controls.Add(this.lbl_warn_target);
@@ -218,9 +223,6 @@ namespace EvviZo
 			this.Controls.Add(this.rbtn_type_MR);
 			this.Controls.Add(this.rbtn_all);
 			this.Controls.Add(this.rbtn_target_date);
-			this.Controls.Add(this.rbtn_range);
-			this.Controls.Add(this.tbx_range_begin);
-			this.Controls.Add(this.tbx_range_end);
 			this.Controls.Add(this.Label1);
 			this.Controls.Add(this.btn_calendar_begin);
 			this.Controls.Add(this.btn_cancel);
@@ -239,6 +241,42 @@ namespace EvviZo
 			this.pnl_range.ResumeLayout(false);
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void Form_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_calendar_begin_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_date_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_ControlMask_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_range_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_target_date_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_all_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_calendar_end_Click(object sender, EventArgs e)
+		{
 		}
 	}
 }

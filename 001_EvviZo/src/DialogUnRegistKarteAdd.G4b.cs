@@ -1,3 +1,5 @@
+using System.Data;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
@@ -143,6 +145,14 @@ namespace EvviZo
 			this.Name = "DialogUnRegistKarteAdd";
 			this.Panel1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void tbx_pet_name_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void DialogUnRegistKarteAdd_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using System.Data;
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -340,19 +341,19 @@ namespace EvviZo
 			//
 			// lbl_vac_date
 			//
-			this.lbl_vac_date.Location = new System.Drawing.Point(272, 413);
+			this.lbl_vac_date.Location = new System.Drawing.Point(6, 18);
 			this.lbl_vac_date.Name = "lbl_vac_date";
 			this.lbl_vac_date.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(378, 413);
+			this.Label4.Location = new System.Drawing.Point(272, 413);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_edit
 			//
-			this.btn_edit.Location = new System.Drawing.Point(484, 413);
+			this.btn_edit.Location = new System.Drawing.Point(378, 413);
 			this.btn_edit.Name = "btn_edit";
 			this.btn_edit.Size = new System.Drawing.Size(88, 28);
 			this.btn_edit.TabIndex = 33;
@@ -361,43 +362,43 @@ namespace EvviZo
 			//
 			// lbl_jump_3week
 			//
-			this.lbl_jump_3week.Location = new System.Drawing.Point(578, 413);
+			this.lbl_jump_3week.Location = new System.Drawing.Point(472, 413);
 			this.lbl_jump_3week.Name = "lbl_jump_3week";
 			this.lbl_jump_3week.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_1month
 			//
-			this.lbl_jump_1month.Location = new System.Drawing.Point(684, 413);
+			this.lbl_jump_1month.Location = new System.Drawing.Point(578, 413);
 			this.lbl_jump_1month.Name = "lbl_jump_1month";
 			this.lbl_jump_1month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_3month
 			//
-			this.lbl_jump_3month.Location = new System.Drawing.Point(12, 447);
+			this.lbl_jump_3month.Location = new System.Drawing.Point(684, 413);
 			this.lbl_jump_3month.Name = "lbl_jump_3month";
 			this.lbl_jump_3month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_6month
 			//
-			this.lbl_jump_6month.Location = new System.Drawing.Point(118, 447);
+			this.lbl_jump_6month.Location = new System.Drawing.Point(12, 447);
 			this.lbl_jump_6month.Name = "lbl_jump_6month";
 			this.lbl_jump_6month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_1year
 			//
-			this.lbl_jump_1year.Location = new System.Drawing.Point(224, 447);
+			this.lbl_jump_1year.Location = new System.Drawing.Point(118, 447);
 			this.lbl_jump_1year.Name = "lbl_jump_1year";
 			this.lbl_jump_1year.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_3year
 			//
-			this.lbl_jump_3year.Location = new System.Drawing.Point(330, 447);
+			this.lbl_jump_3year.Location = new System.Drawing.Point(224, 447);
 			this.lbl_jump_3year.Name = "lbl_jump_3year";
 			this.lbl_jump_3year.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_set_consult_date
 			//
-			this.btn_set_consult_date.Location = new System.Drawing.Point(436, 447);
+			this.btn_set_consult_date.Location = new System.Drawing.Point(330, 447);
 			this.btn_set_consult_date.Name = "btn_set_consult_date";
 			this.btn_set_consult_date.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_consult_date.TabIndex = 40;
@@ -406,7 +407,7 @@ namespace EvviZo
 			//
 			// lbl_consulte_date
 			//
-			this.lbl_consulte_date.Location = new System.Drawing.Point(530, 447);
+			this.lbl_consulte_date.Location = new System.Drawing.Point(424, 447);
 			this.lbl_consulte_date.Name = "lbl_consulte_date";
 			this.lbl_consulte_date.Size = new System.Drawing.Size(100, 20);
 			//
@@ -414,196 +415,196 @@ namespace EvviZo
 			//
 			this.pnl_vac.Location = new System.Drawing.Point(12, 481);
 			this.pnl_vac.Name = "pnl_vac";
-			this.pnl_vac.Size = new System.Drawing.Size(200, 120);
+			this.pnl_vac.Size = new System.Drawing.Size(372, 44);
 			//
 			// pnl_btns
 			//
-			this.pnl_btns.Location = new System.Drawing.Point(218, 481);
+			this.pnl_btns.Location = new System.Drawing.Point(390, 481);
 			this.pnl_btns.Name = "pnl_btns";
 			this.pnl_btns.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label9
 			//
-			this.Label9.Location = new System.Drawing.Point(424, 481);
+			this.Label9.Location = new System.Drawing.Point(596, 481);
 			this.Label9.Name = "Label9";
 			this.Label9.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_abt
 			//
-			this.pnl_abt.Location = new System.Drawing.Point(530, 481);
+			this.pnl_abt.Location = new System.Drawing.Point(12, 607);
 			this.pnl_abt.Name = "pnl_abt";
-			this.pnl_abt.Size = new System.Drawing.Size(200, 120);
+			this.pnl_abt.Size = new System.Drawing.Size(372, 119);
 			//
 			// lbl_jump_3year_vacchk
 			//
-			this.lbl_jump_3year_vacchk.Location = new System.Drawing.Point(12, 607);
+			this.lbl_jump_3year_vacchk.Location = new System.Drawing.Point(390, 607);
 			this.lbl_jump_3year_vacchk.Name = "lbl_jump_3year_vacchk";
 			this.lbl_jump_3year_vacchk.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_1year_vacchk
 			//
-			this.lbl_jump_1year_vacchk.Location = new System.Drawing.Point(118, 607);
+			this.lbl_jump_1year_vacchk.Location = new System.Drawing.Point(496, 607);
 			this.lbl_jump_1year_vacchk.Name = "lbl_jump_1year_vacchk";
 			this.lbl_jump_1year_vacchk.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_6month_vacchk
 			//
-			this.lbl_jump_6month_vacchk.Location = new System.Drawing.Point(224, 607);
+			this.lbl_jump_6month_vacchk.Location = new System.Drawing.Point(602, 607);
 			this.lbl_jump_6month_vacchk.Name = "lbl_jump_6month_vacchk";
 			this.lbl_jump_6month_vacchk.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_3month_vacchk
 			//
-			this.lbl_jump_3month_vacchk.Location = new System.Drawing.Point(330, 607);
+			this.lbl_jump_3month_vacchk.Location = new System.Drawing.Point(12, 732);
 			this.lbl_jump_3month_vacchk.Name = "lbl_jump_3month_vacchk";
 			this.lbl_jump_3month_vacchk.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_1month_vacchk
 			//
-			this.lbl_jump_1month_vacchk.Location = new System.Drawing.Point(436, 607);
+			this.lbl_jump_1month_vacchk.Location = new System.Drawing.Point(118, 732);
 			this.lbl_jump_1month_vacchk.Name = "lbl_jump_1month_vacchk";
 			this.lbl_jump_1month_vacchk.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_3week_vacchk
 			//
-			this.lbl_jump_3week_vacchk.Location = new System.Drawing.Point(542, 607);
+			this.lbl_jump_3week_vacchk.Location = new System.Drawing.Point(224, 732);
 			this.lbl_jump_3week_vacchk.Name = "lbl_jump_3week_vacchk";
 			this.lbl_jump_3week_vacchk.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_vacchk_date_next
 			//
-			this.tbx_vacchk_date_next.Location = new System.Drawing.Point(12, 633);
+			this.tbx_vacchk_date_next.Location = new System.Drawing.Point(330, 732);
 			this.tbx_vacchk_date_next.Name = "tbx_vacchk_date_next";
 			this.tbx_vacchk_date_next.Size = new System.Drawing.Size(160, 23);
 			this.tbx_vacchk_date_next.TabIndex = 52;
 			//
 			// pkscal_vacchk
 			//
-			this.pkscal_vacchk.Location = new System.Drawing.Point(178, 633);
+			this.pkscal_vacchk.Location = new System.Drawing.Point(496, 732);
 			this.pkscal_vacchk.Name = "pkscal_vacchk";
 			this.pkscal_vacchk.Size = new System.Drawing.Size(230, 180);
 			this.pkscal_vacchk.TabIndex = 53;
 			//
 			// Label20
 			//
-			this.Label20.Location = new System.Drawing.Point(414, 633);
+			this.Label20.Location = new System.Drawing.Point(12, 918);
 			this.Label20.Name = "Label20";
 			this.Label20.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label19
 			//
-			this.Label19.Location = new System.Drawing.Point(520, 633);
+			this.Label19.Location = new System.Drawing.Point(118, 918);
 			this.Label19.Name = "Label19";
 			this.Label19.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_vacchk_result
 			//
-			this.pnl_vacchk_result.Location = new System.Drawing.Point(12, 819);
+			this.pnl_vacchk_result.Location = new System.Drawing.Point(224, 918);
 			this.pnl_vacchk_result.Name = "pnl_vacchk_result";
 			this.pnl_vacchk_result.Size = new System.Drawing.Size(200, 120);
 			//
 			// cbbx_vacchk_score3
 			//
-			this.cbbx_vacchk_score3.Location = new System.Drawing.Point(218, 819);
+			this.cbbx_vacchk_score3.Location = new System.Drawing.Point(430, 918);
 			this.cbbx_vacchk_score3.Name = "cbbx_vacchk_score3";
 			this.cbbx_vacchk_score3.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_vacchk_score3.TabIndex = 57;
 			//
 			// cbbx_vacchk_score2
 			//
-			this.cbbx_vacchk_score2.Location = new System.Drawing.Point(384, 819);
+			this.cbbx_vacchk_score2.Location = new System.Drawing.Point(596, 918);
 			this.cbbx_vacchk_score2.Name = "cbbx_vacchk_score2";
 			this.cbbx_vacchk_score2.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_vacchk_score2.TabIndex = 58;
 			//
 			// cbbx_vacchk_score1
 			//
-			this.cbbx_vacchk_score1.Location = new System.Drawing.Point(550, 819);
+			this.cbbx_vacchk_score1.Location = new System.Drawing.Point(12, 1044);
 			this.cbbx_vacchk_score1.Name = "cbbx_vacchk_score1";
 			this.cbbx_vacchk_score1.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_vacchk_score1.TabIndex = 59;
 			//
 			// Label22
 			//
-			this.Label22.Location = new System.Drawing.Point(12, 945);
+			this.Label22.Location = new System.Drawing.Point(178, 1044);
 			this.Label22.Name = "Label22";
 			this.Label22.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label23
 			//
-			this.Label23.Location = new System.Drawing.Point(118, 945);
+			this.Label23.Location = new System.Drawing.Point(284, 1044);
 			this.Label23.Name = "Label23";
 			this.Label23.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label21
 			//
-			this.Label21.Location = new System.Drawing.Point(224, 945);
+			this.Label21.Location = new System.Drawing.Point(390, 1044);
 			this.Label21.Name = "Label21";
 			this.Label21.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_result3
 			//
-			this.lbl_vacchk_result3.Location = new System.Drawing.Point(330, 945);
+			this.lbl_vacchk_result3.Location = new System.Drawing.Point(496, 1044);
 			this.lbl_vacchk_result3.Name = "lbl_vacchk_result3";
 			this.lbl_vacchk_result3.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_result2
 			//
-			this.lbl_vacchk_result2.Location = new System.Drawing.Point(436, 945);
+			this.lbl_vacchk_result2.Location = new System.Drawing.Point(602, 1044);
 			this.lbl_vacchk_result2.Name = "lbl_vacchk_result2";
 			this.lbl_vacchk_result2.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_result1
 			//
-			this.lbl_vacchk_result1.Location = new System.Drawing.Point(542, 945);
+			this.lbl_vacchk_result1.Location = new System.Drawing.Point(12, 1073);
 			this.lbl_vacchk_result1.Name = "lbl_vacchk_result1";
 			this.lbl_vacchk_result1.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_name1
 			//
-			this.lbl_vacchk_name1.Location = new System.Drawing.Point(648, 945);
+			this.lbl_vacchk_name1.Location = new System.Drawing.Point(118, 1073);
 			this.lbl_vacchk_name1.Name = "lbl_vacchk_name1";
 			this.lbl_vacchk_name1.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_name3
 			//
-			this.lbl_vacchk_name3.Location = new System.Drawing.Point(12, 971);
+			this.lbl_vacchk_name3.Location = new System.Drawing.Point(224, 1073);
 			this.lbl_vacchk_name3.Name = "lbl_vacchk_name3";
 			this.lbl_vacchk_name3.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_name2
 			//
-			this.lbl_vacchk_name2.Location = new System.Drawing.Point(118, 971);
+			this.lbl_vacchk_name2.Location = new System.Drawing.Point(330, 1073);
 			this.lbl_vacchk_name2.Name = "lbl_vacchk_name2";
 			this.lbl_vacchk_name2.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label12
 			//
-			this.Label12.Location = new System.Drawing.Point(224, 971);
+			this.Label12.Location = new System.Drawing.Point(436, 1073);
 			this.Label12.Name = "Label12";
 			this.Label12.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label11
 			//
-			this.Label11.Location = new System.Drawing.Point(330, 971);
+			this.Label11.Location = new System.Drawing.Point(542, 1073);
 			this.Label11.Name = "Label11";
 			this.Label11.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vacchk_date
 			//
-			this.lbl_vacchk_date.Location = new System.Drawing.Point(436, 971);
+			this.lbl_vacchk_date.Location = new System.Drawing.Point(648, 1073);
 			this.lbl_vacchk_date.Name = "lbl_vacchk_date";
 			this.lbl_vacchk_date.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label10
 			//
-			this.Label10.Location = new System.Drawing.Point(542, 971);
+			this.Label10.Location = new System.Drawing.Point(12, 1099);
 			this.Label10.Name = "Label10";
 			this.Label10.Size = new System.Drawing.Size(100, 20);
 			//
 			// C1DockingTab1
 			//
-			this.C1DockingTab1.Location = new System.Drawing.Point(12, 997);
+			this.C1DockingTab1.Location = new System.Drawing.Point(12, 1125);
 			this.C1DockingTab1.Name = "C1DockingTab1";
 			this.C1DockingTab1.Size = new System.Drawing.Size(780, 300);
 			this.C1DockingTab1.TabIndex = 73;
@@ -618,19 +619,19 @@ namespace EvviZo
 			//
 			// lbl_DEBUG
 			//
-			this.lbl_DEBUG.Location = new System.Drawing.Point(12, 1303);
+			this.lbl_DEBUG.Location = new System.Drawing.Point(12, 1431);
 			this.lbl_DEBUG.Name = "lbl_DEBUG";
 			this.lbl_DEBUG.Size = new System.Drawing.Size(100, 20);
 			//
 			// Panel2
 			//
-			this.Panel2.Location = new System.Drawing.Point(118, 1303);
+			this.Panel2.Location = new System.Drawing.Point(118, 1431);
 			this.Panel2.Name = "Panel2";
 			this.Panel2.Size = new System.Drawing.Size(200, 120);
 			//
 			// rbtn_vacchk
 			//
-			this.rbtn_vacchk.Location = new System.Drawing.Point(324, 1303);
+			this.rbtn_vacchk.Location = new System.Drawing.Point(324, 1431);
 			this.rbtn_vacchk.Name = "rbtn_vacchk";
 			this.rbtn_vacchk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_vacchk.TabIndex = 78;
@@ -638,7 +639,7 @@ namespace EvviZo
 			//
 			// rbtn_abt
 			//
-			this.rbtn_abt.Location = new System.Drawing.Point(450, 1303);
+			this.rbtn_abt.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_abt.Name = "rbtn_abt";
 			this.rbtn_abt.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_abt.TabIndex = 79;
@@ -646,160 +647,172 @@ namespace EvviZo
 			//
 			// pnl_abt_result
 			//
-			this.pnl_abt_result.Location = new System.Drawing.Point(576, 1303);
+			this.pnl_abt_result.Location = new System.Drawing.Point(130, 18);
 			this.pnl_abt_result.Name = "pnl_abt_result";
-			this.pnl_abt_result.Size = new System.Drawing.Size(200, 120);
+			this.pnl_abt_result.Size = new System.Drawing.Size(372, 74);
 			//
 			// lbl_abt_name3
 			//
-			this.lbl_abt_name3.Location = new System.Drawing.Point(12, 1429);
+			this.lbl_abt_name3.Location = new System.Drawing.Point(6, 45);
 			this.lbl_abt_name3.Name = "lbl_abt_name3";
 			this.lbl_abt_name3.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_abt_name2
 			//
-			this.lbl_abt_name2.Location = new System.Drawing.Point(118, 1429);
+			this.lbl_abt_name2.Location = new System.Drawing.Point(110, 45);
 			this.lbl_abt_name2.Name = "lbl_abt_name2";
 			this.lbl_abt_name2.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_abt_name1
 			//
-			this.lbl_abt_name1.Location = new System.Drawing.Point(224, 1429);
+			this.lbl_abt_name1.Location = new System.Drawing.Point(214, 45);
 			this.lbl_abt_name1.Name = "lbl_abt_name1";
 			this.lbl_abt_name1.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(330, 1429);
+			this.Label13.Location = new System.Drawing.Point(450, 1431);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(436, 1429);
+			this.Label15.Location = new System.Drawing.Point(556, 1431);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label24
 			//
-			this.Label24.Location = new System.Drawing.Point(542, 1429);
+			this.Label24.Location = new System.Drawing.Point(662, 1431);
 			this.Label24.Name = "Label24";
 			this.Label24.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_abt_result_val3
 			//
-			this.tbx_abt_result_val3.Location = new System.Drawing.Point(12, 1455);
+			this.tbx_abt_result_val3.Location = new System.Drawing.Point(6, 18);
 			this.tbx_abt_result_val3.Name = "tbx_abt_result_val3";
 			this.tbx_abt_result_val3.Size = new System.Drawing.Size(160, 23);
 			this.tbx_abt_result_val3.TabIndex = 87;
 			//
 			// tbx_abt_result_val2
 			//
-			this.tbx_abt_result_val2.Location = new System.Drawing.Point(178, 1455);
+			this.tbx_abt_result_val2.Location = new System.Drawing.Point(170, 18);
 			this.tbx_abt_result_val2.Name = "tbx_abt_result_val2";
 			this.tbx_abt_result_val2.Size = new System.Drawing.Size(160, 23);
 			this.tbx_abt_result_val2.TabIndex = 88;
 			//
 			// tbx_abt_result_val1
 			//
-			this.tbx_abt_result_val1.Location = new System.Drawing.Point(344, 1455);
+			this.tbx_abt_result_val1.Location = new System.Drawing.Point(6, 45);
 			this.tbx_abt_result_val1.Name = "tbx_abt_result_val1";
 			this.tbx_abt_result_val1.Size = new System.Drawing.Size(160, 23);
 			this.tbx_abt_result_val1.TabIndex = 89;
 			//
 			// Label26
 			//
-			this.Label26.Location = new System.Drawing.Point(510, 1455);
+			this.Label26.Location = new System.Drawing.Point(12, 1557);
 			this.Label26.Name = "Label26";
 			this.Label26.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_abt_result3
 			//
-			this.lbl_abt_result3.Location = new System.Drawing.Point(616, 1455);
+			this.lbl_abt_result3.Location = new System.Drawing.Point(6, 69);
 			this.lbl_abt_result3.Name = "lbl_abt_result3";
 			this.lbl_abt_result3.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_abt_result2
 			//
-			this.lbl_abt_result2.Location = new System.Drawing.Point(12, 1484);
+			this.lbl_abt_result2.Location = new System.Drawing.Point(110, 69);
 			this.lbl_abt_result2.Name = "lbl_abt_result2";
 			this.lbl_abt_result2.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_abt_result1
 			//
-			this.lbl_abt_result1.Location = new System.Drawing.Point(118, 1484);
+			this.lbl_abt_result1.Location = new System.Drawing.Point(214, 69);
 			this.lbl_abt_result1.Name = "lbl_abt_result1";
 			this.lbl_abt_result1.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label31
 			//
-			this.Label31.Location = new System.Drawing.Point(224, 1484);
+			this.Label31.Location = new System.Drawing.Point(118, 1557);
 			this.Label31.Name = "Label31";
 			this.Label31.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label30
 			//
-			this.Label30.Location = new System.Drawing.Point(330, 1484);
+			this.Label30.Location = new System.Drawing.Point(224, 1557);
 			this.Label30.Name = "Label30";
 			this.Label30.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_adt1
 			//
-			this.pnl_adt1.Location = new System.Drawing.Point(436, 1484);
+			this.pnl_adt1.Location = new System.Drawing.Point(330, 1557);
 			this.pnl_adt1.Name = "pnl_adt1";
 			this.pnl_adt1.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_adt2
 			//
-			this.pnl_adt2.Location = new System.Drawing.Point(12, 1610);
+			this.pnl_adt2.Location = new System.Drawing.Point(536, 1557);
 			this.pnl_adt2.Name = "pnl_adt2";
 			this.pnl_adt2.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_adt3
 			//
-			this.pnl_adt3.Location = new System.Drawing.Point(218, 1610);
+			this.pnl_adt3.Location = new System.Drawing.Point(12, 1683);
 			this.pnl_adt3.Name = "pnl_adt3";
 			this.pnl_adt3.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_vacchk1
 			//
-			this.pnl_vacchk1.Location = new System.Drawing.Point(424, 1610);
+			this.pnl_vacchk1.Location = new System.Drawing.Point(218, 1683);
 			this.pnl_vacchk1.Name = "pnl_vacchk1";
 			this.pnl_vacchk1.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_vacchk2
 			//
-			this.pnl_vacchk2.Location = new System.Drawing.Point(12, 1736);
+			this.pnl_vacchk2.Location = new System.Drawing.Point(424, 1683);
 			this.pnl_vacchk2.Name = "pnl_vacchk2";
 			this.pnl_vacchk2.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_vacchk3
 			//
-			this.pnl_vacchk3.Location = new System.Drawing.Point(218, 1736);
+			this.pnl_vacchk3.Location = new System.Drawing.Point(12, 1809);
 			this.pnl_vacchk3.Name = "pnl_vacchk3";
 			this.pnl_vacchk3.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_abt_info
 			//
-			this.lbl_abt_info.Location = new System.Drawing.Point(424, 1736);
+			this.lbl_abt_info.Location = new System.Drawing.Point(6, 93);
 			this.lbl_abt_info.Name = "lbl_abt_info";
 			this.lbl_abt_info.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_2year
 			//
-			this.lbl_jump_2year.Location = new System.Drawing.Point(530, 1736);
+			this.lbl_jump_2year.Location = new System.Drawing.Point(218, 1809);
 			this.lbl_jump_2year.Name = "lbl_jump_2year";
 			this.lbl_jump_2year.Size = new System.Drawing.Size(100, 20);
+			this.pnl_vac.Controls.Add(this.lbl_vac_date);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
+			this.pnl_abt.Controls.Add(this.rbtn_abt);
+			this.pnl_abt.Controls.Add(this.pnl_abt_result);
+			this.pnl_abt.Controls.Add(this.lbl_abt_name3);
+			this.pnl_abt.Controls.Add(this.lbl_abt_name2);
+			this.pnl_abt.Controls.Add(this.lbl_abt_name1);
+			this.pnl_abt_result.Controls.Add(this.tbx_abt_result_val3);
+			this.pnl_abt_result.Controls.Add(this.tbx_abt_result_val2);
+			this.pnl_abt_result.Controls.Add(this.tbx_abt_result_val1);
+			this.pnl_abt.Controls.Add(this.lbl_abt_result3);
+			this.pnl_abt.Controls.Add(this.lbl_abt_result2);
+			this.pnl_abt.Controls.Add(this.lbl_abt_result1);
+			this.pnl_abt.Controls.Add(this.lbl_abt_info);
 			//
 			// DialogVaccineAddEdit
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 1868);
+			this.ClientSize = new System.Drawing.Size(820, 1941);
 			this.Controls.Add(this.lbl_jump_2year);
-			this.Controls.Add(this.lbl_abt_info);
 			this.Controls.Add(this.pnl_vacchk3);
 			this.Controls.Add(this.pnl_vacchk2);
 			this.Controls.Add(this.pnl_vacchk1);
@@ -808,21 +821,10 @@ namespace EvviZo
 			this.Controls.Add(this.pnl_adt1);
 			this.Controls.Add(this.Label30);
 			this.Controls.Add(this.Label31);
-			this.Controls.Add(this.lbl_abt_result1);
-			this.Controls.Add(this.lbl_abt_result2);
-			this.Controls.Add(this.lbl_abt_result3);
 			this.Controls.Add(this.Label26);
-			this.Controls.Add(this.tbx_abt_result_val1);
-			this.Controls.Add(this.tbx_abt_result_val2);
-			this.Controls.Add(this.tbx_abt_result_val3);
 			this.Controls.Add(this.Label24);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.Label13);
-			this.Controls.Add(this.lbl_abt_name1);
-			this.Controls.Add(this.lbl_abt_name2);
-			this.Controls.Add(this.lbl_abt_name3);
-			this.Controls.Add(this.pnl_abt_result);
-			this.Controls.Add(this.rbtn_abt);
 			this.Controls.Add(this.rbtn_vacchk);
 			this.Controls.Add(this.Panel2);
 			this.Controls.Add(this.lbl_DEBUG);
@@ -868,7 +870,6 @@ namespace EvviZo
 			this.Controls.Add(this.lbl_jump_3week);
 			this.Controls.Add(this.btn_edit);
 			this.Controls.Add(this.Label4);
-			this.Controls.Add(this.lbl_vac_date);
 			this.Controls.Add(this.tbx_vacdate_next);
 			this.Controls.Add(this.btn_cancel);
 			this.Controls.Add(this.btn_add);
@@ -922,6 +923,150 @@ namespace EvviZo
 			this.pnl_vacchk2.ResumeLayout(false);
 			this.pnl_vacchk3.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void pkscal_DateChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vactype_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_KeyDown(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_DropDownClosed(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_DropDown(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacname_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_add_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_vacdate_next_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_vacdate_next_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_edit_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3week_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_1month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_6month_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_1year_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3year_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_set_consult_date_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3year_vacchk_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_1year_vacchk_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_6month_vacchk_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3month_vacchk_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_1month_vacchk_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_3week_vacchk_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_vacchk_date_next_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_vacchk_date_next_Enter(object sender, EventArgs e)
+		{
+		}
+
+		private void pkscal_vacchk_DateChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacchk_score3_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacchk_score2_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_vacchk_score1_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_vacchk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_abt_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_abt_result_val_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_jump_2year_Click(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -4,13 +4,13 @@ using System.Data;
 using System.Windows.Forms;
 using System.Data.SqlClient;
 using System.Drawing;
-using w = PetCrew7.Functions.SystemConfiguration;
-using g = PetCrew7.Functions.Constants;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    using w = global::w.ag;
+    using g = PetCrew7.Functions.Constants;
     public partial class DialogVisitorAddCustPet : Form
     {
 

@@ -1132,7 +1132,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
 
     private partial class Thumbnail
     {
-        private Peaks.Common64.Control.PanelEx panel;
+        private PanelEx panel;
 
         private global::System.Windows.Forms.PictureBox pictureBox;
 
@@ -1216,7 +1216,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
             this.perforation = false;
             // The panel passed in must actually be a PanelEx, or this cast throws
             // InvalidCastException.
-            this.panel = (Peaks.Common64.Control.PanelEx)pnl;
+            this.panel = (PanelEx)pnl;
             this.pictureBox = pbx;
             this.dateLabel = lbl_date;
             this.perforationLeftPanel = pnl_parfo_L;
@@ -1241,7 +1241,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
         /// <summary>
         /// サムネールパネル
         /// </summary>
-        public Peaks.Common64.Control.PanelEx PNL
+        public PanelEx PNL
         {
             get
             {

@@ -2,6 +2,7 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
+		private FormHidingEventHandler mue;
 		private w.x mta;
 		private string mxj;
 		private System.Data.DataTable mya;

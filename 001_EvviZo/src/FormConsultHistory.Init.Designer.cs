@@ -541,6 +541,7 @@ namespace EvviZo
 			C1SuperTooltip1 = new C1.Win.C1SuperTooltip.C1SuperTooltip();
 			C1Report1 = new C1.C1Report.C1Report();
 			C1ContextMenu1 = new C1.Win.C1Command.C1ContextMenu();
+			mvr = new C1.Win.C1SuperTooltip.C1SuperTooltip();
 			NextButton = new Label();
 			ExportDropDown = new Panel();
 			SaveButton = new Label();
@@ -1122,6 +1123,7 @@ namespace EvviZo
 			mrh = new System.Windows.Forms.GroupBox();
 			mrp = new System.Windows.Forms.GroupBox();
 			mru = new System.Windows.Forms.PictureBox();
+			mxh = new System.Windows.Forms.WebBrowser();
 			panel14.SuspendLayout();
 			panel13.SuspendLayout();
 			consultHistoryPanel.SuspendLayout();
@@ -5304,6 +5306,12 @@ namespace EvviZo
 			mru.MouseLeave += nbz;
 			mru.MouseEnter += nby;
 			// 
+			// mxh
+			// 
+			mxh.Location = new Point(690, 5998);
+			mxh.Name = "mxh";
+			mxh.Size = new Size(480, 320);
+			// 
 			// sizerLight
 			// 
 			// 
@@ -5329,6 +5337,9 @@ namespace EvviZo
 			// 
 			// 
 			// C1ContextMenu1
+			// 
+			// 
+			// mvr
 			// 
 			// 
 			// FormConsultHistory
@@ -5726,6 +5737,7 @@ namespace EvviZo
 			Controls.Add(mrh);
 			Controls.Add(mrp);
 			Controls.Add(mru);
+			Controls.Add(mxh);
 			Name = "FormConsultHistory";
 			Text = "FormConsultHistory";
 			((ISupportInitialize)mru).EndInit();

@@ -252,7 +252,7 @@ namespace EvviZo
 
             try
             {
-                str_sql = wyg(fe_cust_split);
+                str_sql = BuildPetUpdateSql(fe_cust_split);
 
                 // 動物情報内容の書き込みの際に、T-SQL が扱える形に、文字列をパラメータとして渡す。
                 cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
@@ -342,7 +342,7 @@ namespace EvviZo
 
             if (dialog.is_exclude)  // 当該ペットの除外
             {
-                if (!is_only_1_pet && !(ntf(nqu)))
+                if (!is_only_1_pet && !(ConfirmExcludedPet(nqu)))
                 {
                     return;
                 }
@@ -363,7 +363,7 @@ namespace EvviZo
 
                 if (this.a(nqu, customer_id_movedest, custname_movedest, karte_no_movedest))
                 {
-                    wx(new_customer_no);
+                    SetCustDetail(new_customer_no);
                     F(new_customer_no, karte_no_movedest);
                 }
             }
@@ -371,7 +371,7 @@ namespace EvviZo
             {
                 // 新規顧客情報を作成
                 string customer_no_splitdest = dialog.customer_no_splitdest; // 新規顧客番号
-                P(customer_no_splitdest);
+                AddCustNo(customer_no_splitdest);
 
                 // ・　共通
                 w.a fm_cust_split = new w.a();
@@ -411,7 +411,7 @@ namespace EvviZo
                                     cn.Dispose();
                             }
 
-                            wx(customer_no_split.Split('-')[0]);
+                            SetCustDetail(customer_no_split.Split('-')[0]);
                             F(customer_no_split.Split('-')[0], customer_no_split);
 
                             if (global::w.ag.xis())
@@ -422,12 +422,12 @@ namespace EvviZo
                         }
                         else
                         {
-                            H(customer_no_splitdest);
+                            DeleteCustNo(customer_no_splitdest);
                         }
                     }
                     else
                     {
-                        H(customer_no_splitdest);
+                        DeleteCustNo(customer_no_splitdest);
                     }
                 }
             }
@@ -464,11 +464,11 @@ namespace EvviZo
 
                     // 残りのお客様がいる場合
                     global::w.e.ShowNotice(global::g.kk.alxh());
-                    recent_w = G(fm_cust_current.mf);
-                    wx(recent_w);
+                    recent_w = FindPrecedingCustNo(fm_cust_current.mf);
+                    SetCustDetail(recent_w);
 
                     // 通知バーを更新できるように外部保持
-                    wc(recent_w);
+                    SetPetsDetail(recent_w);
                     global::a.ab.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
 
                 }

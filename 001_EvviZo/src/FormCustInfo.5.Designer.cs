@@ -236,8 +236,8 @@ namespace EvviZo
                 string Text = (string)kk.akyd() + nqt.mf + (string)kk.akye() + nqu.aao + (string)kk.alcu();
                 string Caption = (string)kk.altg();
                 MessageBox.Show(Text, Caption, MessageBoxButtons.OK, MessageBoxIcon.Information);
-                this.wx(nqt.mf);
-                this.wc(nqt.mf);
+                this.SetCustDetail(nqt.mf);
+                this.SetPetsDetail(nqt.mf);
                 return;
             }
             if (!this.a(nqu.w, nqt.w))

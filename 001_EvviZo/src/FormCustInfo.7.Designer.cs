@@ -5,7 +5,6 @@ using System.Data;
 using System.Runtime.CompilerServices;
 using System.Text;
 using System.Windows.Forms;
-using w = global::w;
 using kk = global::g.kk;
 using C1.Win.C1Command;
 using C1.Win.C1Input;

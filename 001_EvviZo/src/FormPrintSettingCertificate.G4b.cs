@@ -303,7 +303,7 @@ namespace EvviZo
 			//
 			// cbx_comment_fk
 			//
-			this.cbx_comment_fk.Location = new System.Drawing.Point(390, 604);
+			this.cbx_comment_fk.Location = new System.Drawing.Point(6, 18);
 			this.cbx_comment_fk.Name = "cbx_comment_fk";
 			this.cbx_comment_fk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_comment_fk.TabIndex = 18;
@@ -311,7 +311,7 @@ namespace EvviZo
 			//
 			// cbx_comment_nk
 			//
-			this.cbx_comment_nk.Location = new System.Drawing.Point(516, 604);
+			this.cbx_comment_nk.Location = new System.Drawing.Point(6, 18);
 			this.cbx_comment_nk.Name = "cbx_comment_nk";
 			this.cbx_comment_nk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_comment_nk.TabIndex = 19;
@@ -319,20 +319,20 @@ namespace EvviZo
 			//
 			// pnl_fi
 			//
-			this.pnl_fi.Location = new System.Drawing.Point(12, 630);
+			this.pnl_fi.Location = new System.Drawing.Point(390, 604);
 			this.pnl_fi.Name = "pnl_fi";
 			this.pnl_fi.Size = new System.Drawing.Size(200, 120);
 			//
 			// gbx_rep_fi
 			//
-			this.gbx_rep_fi.Location = new System.Drawing.Point(218, 630);
+			this.gbx_rep_fi.Location = new System.Drawing.Point(596, 604);
 			this.gbx_rep_fi.Name = "gbx_rep_fi";
 			this.gbx_rep_fi.Size = new System.Drawing.Size(200, 120);
 			this.gbx_rep_fi.TabStop = false;
 			//
 			// rbtn_attending_fi
 			//
-			this.rbtn_attending_fi.Location = new System.Drawing.Point(424, 630);
+			this.rbtn_attending_fi.Location = new System.Drawing.Point(12, 730);
 			this.rbtn_attending_fi.Name = "rbtn_attending_fi";
 			this.rbtn_attending_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_fi.TabIndex = 22;
@@ -340,7 +340,7 @@ namespace EvviZo
 			//
 			// rbtn_director_fi
 			//
-			this.rbtn_director_fi.Location = new System.Drawing.Point(550, 630);
+			this.rbtn_director_fi.Location = new System.Drawing.Point(138, 730);
 			this.rbtn_director_fi.Name = "rbtn_director_fi";
 			this.rbtn_director_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_fi.TabIndex = 23;
@@ -348,27 +348,27 @@ namespace EvviZo
 			//
 			// cbbx_repname_fi
 			//
-			this.cbbx_repname_fi.Location = new System.Drawing.Point(12, 756);
+			this.cbbx_repname_fi.Location = new System.Drawing.Point(264, 730);
 			this.cbbx_repname_fi.Name = "cbbx_repname_fi";
 			this.cbbx_repname_fi.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_repname_fi.TabIndex = 24;
 			//
 			// pnl_ky
 			//
-			this.pnl_ky.Location = new System.Drawing.Point(178, 756);
+			this.pnl_ky.Location = new System.Drawing.Point(12, 759);
 			this.pnl_ky.Name = "pnl_ky";
-			this.pnl_ky.Size = new System.Drawing.Size(200, 120);
+			this.pnl_ky.Size = new System.Drawing.Size(372, 111);
 			//
 			// gbx_rep_ky
 			//
-			this.gbx_rep_ky.Location = new System.Drawing.Point(384, 756);
+			this.gbx_rep_ky.Location = new System.Drawing.Point(390, 759);
 			this.gbx_rep_ky.Name = "gbx_rep_ky";
 			this.gbx_rep_ky.Size = new System.Drawing.Size(200, 120);
 			this.gbx_rep_ky.TabStop = false;
 			//
 			// rbtn_attending_ky
 			//
-			this.rbtn_attending_ky.Location = new System.Drawing.Point(590, 756);
+			this.rbtn_attending_ky.Location = new System.Drawing.Point(596, 759);
 			this.rbtn_attending_ky.Name = "rbtn_attending_ky";
 			this.rbtn_attending_ky.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_ky.TabIndex = 27;
@@ -376,7 +376,7 @@ namespace EvviZo
 			//
 			// rbtn_director_ky
 			//
-			this.rbtn_director_ky.Location = new System.Drawing.Point(12, 882);
+			this.rbtn_director_ky.Location = new System.Drawing.Point(12, 885);
 			this.rbtn_director_ky.Name = "rbtn_director_ky";
 			this.rbtn_director_ky.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_ky.TabIndex = 28;
@@ -384,21 +384,21 @@ namespace EvviZo
 			//
 			// cbbx_repname_ky
 			//
-			this.cbbx_repname_ky.Location = new System.Drawing.Point(138, 882);
+			this.cbbx_repname_ky.Location = new System.Drawing.Point(138, 885);
 			this.cbbx_repname_ky.Name = "cbbx_repname_ky";
 			this.cbbx_repname_ky.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_repname_ky.TabIndex = 29;
 			//
 			// gbx_rep_nk
 			//
-			this.gbx_rep_nk.Location = new System.Drawing.Point(304, 882);
+			this.gbx_rep_nk.Location = new System.Drawing.Point(304, 885);
 			this.gbx_rep_nk.Name = "gbx_rep_nk";
 			this.gbx_rep_nk.Size = new System.Drawing.Size(200, 120);
 			this.gbx_rep_nk.TabStop = false;
 			//
 			// rbtn_attending_nk
 			//
-			this.rbtn_attending_nk.Location = new System.Drawing.Point(510, 882);
+			this.rbtn_attending_nk.Location = new System.Drawing.Point(510, 885);
 			this.rbtn_attending_nk.Name = "rbtn_attending_nk";
 			this.rbtn_attending_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_nk.TabIndex = 31;
@@ -406,7 +406,7 @@ namespace EvviZo
 			//
 			// rbtn_director_nk
 			//
-			this.rbtn_director_nk.Location = new System.Drawing.Point(636, 882);
+			this.rbtn_director_nk.Location = new System.Drawing.Point(636, 885);
 			this.rbtn_director_nk.Name = "rbtn_director_nk";
 			this.rbtn_director_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_nk.TabIndex = 32;
@@ -414,21 +414,21 @@ namespace EvviZo
 			//
 			// cbbx_repname_nk
 			//
-			this.cbbx_repname_nk.Location = new System.Drawing.Point(12, 1008);
+			this.cbbx_repname_nk.Location = new System.Drawing.Point(12, 1011);
 			this.cbbx_repname_nk.Name = "cbbx_repname_nk";
 			this.cbbx_repname_nk.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_repname_nk.TabIndex = 33;
 			//
 			// gbx_rep_fk
 			//
-			this.gbx_rep_fk.Location = new System.Drawing.Point(178, 1008);
+			this.gbx_rep_fk.Location = new System.Drawing.Point(178, 1011);
 			this.gbx_rep_fk.Name = "gbx_rep_fk";
 			this.gbx_rep_fk.Size = new System.Drawing.Size(200, 120);
 			this.gbx_rep_fk.TabStop = false;
 			//
 			// rbtn_attending_fk
 			//
-			this.rbtn_attending_fk.Location = new System.Drawing.Point(384, 1008);
+			this.rbtn_attending_fk.Location = new System.Drawing.Point(384, 1011);
 			this.rbtn_attending_fk.Name = "rbtn_attending_fk";
 			this.rbtn_attending_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_fk.TabIndex = 35;
@@ -436,7 +436,7 @@ namespace EvviZo
 			//
 			// rbtn_director_fk
 			//
-			this.rbtn_director_fk.Location = new System.Drawing.Point(510, 1008);
+			this.rbtn_director_fk.Location = new System.Drawing.Point(510, 1011);
 			this.rbtn_director_fk.Name = "rbtn_director_fk";
 			this.rbtn_director_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_fk.TabIndex = 36;
@@ -444,21 +444,21 @@ namespace EvviZo
 			//
 			// cbbx_repname_fk
 			//
-			this.cbbx_repname_fk.Location = new System.Drawing.Point(636, 1008);
+			this.cbbx_repname_fk.Location = new System.Drawing.Point(636, 1011);
 			this.cbbx_repname_fk.Name = "cbbx_repname_fk";
 			this.cbbx_repname_fk.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_repname_fk.TabIndex = 37;
 			//
 			// gbx_interval
 			//
-			this.gbx_interval.Location = new System.Drawing.Point(12, 1134);
+			this.gbx_interval.Location = new System.Drawing.Point(12, 1137);
 			this.gbx_interval.Name = "gbx_interval";
 			this.gbx_interval.Size = new System.Drawing.Size(200, 120);
 			this.gbx_interval.TabStop = false;
 			//
 			// rbtn_1month
 			//
-			this.rbtn_1month.Location = new System.Drawing.Point(218, 1134);
+			this.rbtn_1month.Location = new System.Drawing.Point(218, 1137);
 			this.rbtn_1month.Name = "rbtn_1month";
 			this.rbtn_1month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_1month.TabIndex = 39;
@@ -466,7 +466,7 @@ namespace EvviZo
 			//
 			// rbtn_12month
 			//
-			this.rbtn_12month.Location = new System.Drawing.Point(344, 1134);
+			this.rbtn_12month.Location = new System.Drawing.Point(344, 1137);
 			this.rbtn_12month.Name = "rbtn_12month";
 			this.rbtn_12month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_12month.TabIndex = 40;
@@ -474,7 +474,7 @@ namespace EvviZo
 			//
 			// rbtn_6month
 			//
-			this.rbtn_6month.Location = new System.Drawing.Point(470, 1134);
+			this.rbtn_6month.Location = new System.Drawing.Point(470, 1137);
 			this.rbtn_6month.Name = "rbtn_6month";
 			this.rbtn_6month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_6month.TabIndex = 41;
@@ -482,26 +482,26 @@ namespace EvviZo
 			//
 			// pnl_comment_nk
 			//
-			this.pnl_comment_nk.Location = new System.Drawing.Point(596, 1134);
+			this.pnl_comment_nk.Location = new System.Drawing.Point(12, 1263);
 			this.pnl_comment_nk.Name = "pnl_comment_nk";
-			this.pnl_comment_nk.Size = new System.Drawing.Size(200, 120);
+			this.pnl_comment_nk.Size = new System.Drawing.Size(372, 71);
 			//
 			// lbl_comment_nk
 			//
-			this.lbl_comment_nk.Location = new System.Drawing.Point(12, 1260);
+			this.lbl_comment_nk.Location = new System.Drawing.Point(130, 18);
 			this.lbl_comment_nk.Name = "lbl_comment_nk";
 			this.lbl_comment_nk.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbbx_comment_nk
 			//
-			this.cbbx_comment_nk.Location = new System.Drawing.Point(118, 1260);
+			this.cbbx_comment_nk.Location = new System.Drawing.Point(6, 42);
 			this.cbbx_comment_nk.Name = "cbbx_comment_nk";
 			this.cbbx_comment_nk.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_comment_nk.TabIndex = 44;
 			//
 			// cbx_job_title_va
 			//
-			this.cbx_job_title_va.Location = new System.Drawing.Point(284, 1260);
+			this.cbx_job_title_va.Location = new System.Drawing.Point(390, 1263);
 			this.cbx_job_title_va.Name = "cbx_job_title_va";
 			this.cbx_job_title_va.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title_va.TabIndex = 45;
@@ -509,7 +509,7 @@ namespace EvviZo
 			//
 			// cbx_job_title_fi
 			//
-			this.cbx_job_title_fi.Location = new System.Drawing.Point(410, 1260);
+			this.cbx_job_title_fi.Location = new System.Drawing.Point(516, 1263);
 			this.cbx_job_title_fi.Name = "cbx_job_title_fi";
 			this.cbx_job_title_fi.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title_fi.TabIndex = 46;
@@ -517,7 +517,7 @@ namespace EvviZo
 			//
 			// cbx_job_title_ky
 			//
-			this.cbx_job_title_ky.Location = new System.Drawing.Point(536, 1260);
+			this.cbx_job_title_ky.Location = new System.Drawing.Point(642, 1263);
 			this.cbx_job_title_ky.Name = "cbx_job_title_ky";
 			this.cbx_job_title_ky.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title_ky.TabIndex = 47;
@@ -525,7 +525,7 @@ namespace EvviZo
 			//
 			// cbx_job_title_fk
 			//
-			this.cbx_job_title_fk.Location = new System.Drawing.Point(662, 1260);
+			this.cbx_job_title_fk.Location = new System.Drawing.Point(12, 1340);
 			this.cbx_job_title_fk.Name = "cbx_job_title_fk";
 			this.cbx_job_title_fk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title_fk.TabIndex = 48;
@@ -533,7 +533,7 @@ namespace EvviZo
 			//
 			// cbx_job_title_nk
 			//
-			this.cbx_job_title_nk.Location = new System.Drawing.Point(12, 1289);
+			this.cbx_job_title_nk.Location = new System.Drawing.Point(138, 1340);
 			this.cbx_job_title_nk.Name = "cbx_job_title_nk";
 			this.cbx_job_title_nk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title_nk.TabIndex = 49;
@@ -541,58 +541,58 @@ namespace EvviZo
 			//
 			// pnl_ky_number
 			//
-			this.pnl_ky_number.Location = new System.Drawing.Point(138, 1289);
+			this.pnl_ky_number.Location = new System.Drawing.Point(6, 18);
 			this.pnl_ky_number.Name = "pnl_ky_number";
-			this.pnl_ky_number.Size = new System.Drawing.Size(200, 120);
+			this.pnl_ky_number.Size = new System.Drawing.Size(372, 122);
 			//
 			// tbx_ky_number
 			//
-			this.tbx_ky_number.Location = new System.Drawing.Point(344, 1289);
+			this.tbx_ky_number.Location = new System.Drawing.Point(6, 18);
 			this.tbx_ky_number.Name = "tbx_ky_number";
 			this.tbx_ky_number.Size = new System.Drawing.Size(160, 23);
 			this.tbx_ky_number.TabIndex = 51;
 			//
 			// lbl_ky_number_cap
 			//
-			this.lbl_ky_number_cap.Location = new System.Drawing.Point(510, 1289);
+			this.lbl_ky_number_cap.Location = new System.Drawing.Point(170, 18);
 			this.lbl_ky_number_cap.Name = "lbl_ky_number_cap";
 			this.lbl_ky_number_cap.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ky_number_msg
 			//
-			this.lbl_ky_number_msg.Location = new System.Drawing.Point(616, 1289);
+			this.lbl_ky_number_msg.Location = new System.Drawing.Point(6, 45);
 			this.lbl_ky_number_msg.Name = "lbl_ky_number_msg";
 			this.lbl_ky_number_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label3
 			//
-			this.Label3.Location = new System.Drawing.Point(12, 1415);
+			this.Label3.Location = new System.Drawing.Point(264, 1340);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbbx_co_hc
 			//
-			this.cbbx_co_hc.Location = new System.Drawing.Point(118, 1415);
+			this.cbbx_co_hc.Location = new System.Drawing.Point(370, 1340);
 			this.cbbx_co_hc.Name = "cbbx_co_hc";
 			this.cbbx_co_hc.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_co_hc.TabIndex = 55;
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(284, 1415);
+			this.Label4.Location = new System.Drawing.Point(536, 1340);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_pet_va
 			//
-			this.gbx_pet_va.Location = new System.Drawing.Point(390, 1415);
+			this.gbx_pet_va.Location = new System.Drawing.Point(12, 1369);
 			this.gbx_pet_va.Name = "gbx_pet_va";
-			this.gbx_pet_va.Size = new System.Drawing.Size(200, 120);
+			this.gbx_pet_va.Size = new System.Drawing.Size(372, 44);
 			this.gbx_pet_va.TabStop = false;
 			//
 			// rbtn_pet_age_va
 			//
-			this.rbtn_pet_age_va.Location = new System.Drawing.Point(596, 1415);
+			this.rbtn_pet_age_va.Location = new System.Drawing.Point(390, 1369);
 			this.rbtn_pet_age_va.Name = "rbtn_pet_age_va";
 			this.rbtn_pet_age_va.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_va.TabIndex = 58;
@@ -600,13 +600,13 @@ namespace EvviZo
 			//
 			// lbl_pet_va
 			//
-			this.lbl_pet_va.Location = new System.Drawing.Point(12, 1541);
+			this.lbl_pet_va.Location = new System.Drawing.Point(6, 18);
 			this.lbl_pet_va.Name = "lbl_pet_va";
 			this.lbl_pet_va.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbx_pet_chan_va
 			//
-			this.cbx_pet_chan_va.Location = new System.Drawing.Point(118, 1541);
+			this.cbx_pet_chan_va.Location = new System.Drawing.Point(516, 1369);
 			this.cbx_pet_chan_va.Name = "cbx_pet_chan_va";
 			this.cbx_pet_chan_va.Size = new System.Drawing.Size(120, 20);
 			this.cbx_pet_chan_va.TabIndex = 60;
@@ -614,7 +614,7 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_va
 			//
-			this.rbtn_pet_birth_va.Location = new System.Drawing.Point(244, 1541);
+			this.rbtn_pet_birth_va.Location = new System.Drawing.Point(642, 1369);
 			this.rbtn_pet_birth_va.Name = "rbtn_pet_birth_va";
 			this.rbtn_pet_birth_va.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_va.TabIndex = 61;
@@ -622,14 +622,14 @@ namespace EvviZo
 			//
 			// gbx_pet_fi
 			//
-			this.gbx_pet_fi.Location = new System.Drawing.Point(370, 1541);
+			this.gbx_pet_fi.Location = new System.Drawing.Point(12, 1419);
 			this.gbx_pet_fi.Name = "gbx_pet_fi";
-			this.gbx_pet_fi.Size = new System.Drawing.Size(200, 120);
+			this.gbx_pet_fi.Size = new System.Drawing.Size(372, 44);
 			this.gbx_pet_fi.TabStop = false;
 			//
 			// rbtn_pet_age_fi
 			//
-			this.rbtn_pet_age_fi.Location = new System.Drawing.Point(576, 1541);
+			this.rbtn_pet_age_fi.Location = new System.Drawing.Point(390, 1419);
 			this.rbtn_pet_age_fi.Name = "rbtn_pet_age_fi";
 			this.rbtn_pet_age_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_fi.TabIndex = 63;
@@ -637,13 +637,13 @@ namespace EvviZo
 			//
 			// lbl_pet_fi
 			//
-			this.lbl_pet_fi.Location = new System.Drawing.Point(12, 1667);
+			this.lbl_pet_fi.Location = new System.Drawing.Point(6, 18);
 			this.lbl_pet_fi.Name = "lbl_pet_fi";
 			this.lbl_pet_fi.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbx_pet_chan_fi
 			//
-			this.cbx_pet_chan_fi.Location = new System.Drawing.Point(118, 1667);
+			this.cbx_pet_chan_fi.Location = new System.Drawing.Point(516, 1419);
 			this.cbx_pet_chan_fi.Name = "cbx_pet_chan_fi";
 			this.cbx_pet_chan_fi.Size = new System.Drawing.Size(120, 20);
 			this.cbx_pet_chan_fi.TabIndex = 65;
@@ -651,7 +651,7 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_fi
 			//
-			this.rbtn_pet_birth_fi.Location = new System.Drawing.Point(244, 1667);
+			this.rbtn_pet_birth_fi.Location = new System.Drawing.Point(642, 1419);
 			this.rbtn_pet_birth_fi.Name = "rbtn_pet_birth_fi";
 			this.rbtn_pet_birth_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_fi.TabIndex = 66;
@@ -659,14 +659,14 @@ namespace EvviZo
 			//
 			// gbx_pet_fk
 			//
-			this.gbx_pet_fk.Location = new System.Drawing.Point(370, 1667);
+			this.gbx_pet_fk.Location = new System.Drawing.Point(12, 1469);
 			this.gbx_pet_fk.Name = "gbx_pet_fk";
-			this.gbx_pet_fk.Size = new System.Drawing.Size(200, 120);
+			this.gbx_pet_fk.Size = new System.Drawing.Size(372, 44);
 			this.gbx_pet_fk.TabStop = false;
 			//
 			// rbtn_pet_age_fk
 			//
-			this.rbtn_pet_age_fk.Location = new System.Drawing.Point(576, 1667);
+			this.rbtn_pet_age_fk.Location = new System.Drawing.Point(390, 1469);
 			this.rbtn_pet_age_fk.Name = "rbtn_pet_age_fk";
 			this.rbtn_pet_age_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_fk.TabIndex = 68;
@@ -674,13 +674,13 @@ namespace EvviZo
 			//
 			// lbl_pet_fk
 			//
-			this.lbl_pet_fk.Location = new System.Drawing.Point(12, 1793);
+			this.lbl_pet_fk.Location = new System.Drawing.Point(6, 18);
 			this.lbl_pet_fk.Name = "lbl_pet_fk";
 			this.lbl_pet_fk.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbx_pet_chan_fk
 			//
-			this.cbx_pet_chan_fk.Location = new System.Drawing.Point(118, 1793);
+			this.cbx_pet_chan_fk.Location = new System.Drawing.Point(516, 1469);
 			this.cbx_pet_chan_fk.Name = "cbx_pet_chan_fk";
 			this.cbx_pet_chan_fk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_pet_chan_fk.TabIndex = 70;
@@ -688,7 +688,7 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_fk
 			//
-			this.rbtn_pet_birth_fk.Location = new System.Drawing.Point(244, 1793);
+			this.rbtn_pet_birth_fk.Location = new System.Drawing.Point(642, 1469);
 			this.rbtn_pet_birth_fk.Name = "rbtn_pet_birth_fk";
 			this.rbtn_pet_birth_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_fk.TabIndex = 71;
@@ -696,14 +696,14 @@ namespace EvviZo
 			//
 			// gbx_pet_nk
 			//
-			this.gbx_pet_nk.Location = new System.Drawing.Point(370, 1793);
+			this.gbx_pet_nk.Location = new System.Drawing.Point(12, 1519);
 			this.gbx_pet_nk.Name = "gbx_pet_nk";
-			this.gbx_pet_nk.Size = new System.Drawing.Size(200, 120);
+			this.gbx_pet_nk.Size = new System.Drawing.Size(372, 44);
 			this.gbx_pet_nk.TabStop = false;
 			//
 			// rbtn_pet_age_nk
 			//
-			this.rbtn_pet_age_nk.Location = new System.Drawing.Point(576, 1793);
+			this.rbtn_pet_age_nk.Location = new System.Drawing.Point(390, 1519);
 			this.rbtn_pet_age_nk.Name = "rbtn_pet_age_nk";
 			this.rbtn_pet_age_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_nk.TabIndex = 73;
@@ -711,13 +711,13 @@ namespace EvviZo
 			//
 			// lbl_pet_nk
 			//
-			this.lbl_pet_nk.Location = new System.Drawing.Point(12, 1919);
+			this.lbl_pet_nk.Location = new System.Drawing.Point(6, 18);
 			this.lbl_pet_nk.Name = "lbl_pet_nk";
 			this.lbl_pet_nk.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbx_pet_chan_nk
 			//
-			this.cbx_pet_chan_nk.Location = new System.Drawing.Point(118, 1919);
+			this.cbx_pet_chan_nk.Location = new System.Drawing.Point(516, 1519);
 			this.cbx_pet_chan_nk.Name = "cbx_pet_chan_nk";
 			this.cbx_pet_chan_nk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_pet_chan_nk.TabIndex = 75;
@@ -725,7 +725,7 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_nk
 			//
-			this.rbtn_pet_birth_nk.Location = new System.Drawing.Point(244, 1919);
+			this.rbtn_pet_birth_nk.Location = new System.Drawing.Point(642, 1519);
 			this.rbtn_pet_birth_nk.Name = "rbtn_pet_birth_nk";
 			this.rbtn_pet_birth_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_nk.TabIndex = 76;
@@ -733,7 +733,7 @@ namespace EvviZo
 			//
 			// cbx_print_dupe_va
 			//
-			this.cbx_print_dupe_va.Location = new System.Drawing.Point(370, 1919);
+			this.cbx_print_dupe_va.Location = new System.Drawing.Point(6, 18);
 			this.cbx_print_dupe_va.Name = "cbx_print_dupe_va";
 			this.cbx_print_dupe_va.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe_va.TabIndex = 77;
@@ -741,7 +741,7 @@ namespace EvviZo
 			//
 			// cbx_print_dupe_fi
 			//
-			this.cbx_print_dupe_fi.Location = new System.Drawing.Point(496, 1919);
+			this.cbx_print_dupe_fi.Location = new System.Drawing.Point(130, 18);
 			this.cbx_print_dupe_fi.Name = "cbx_print_dupe_fi";
 			this.cbx_print_dupe_fi.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe_fi.TabIndex = 78;
@@ -749,7 +749,7 @@ namespace EvviZo
 			//
 			// cbx_print_dupe_fk
 			//
-			this.cbx_print_dupe_fk.Location = new System.Drawing.Point(622, 1919);
+			this.cbx_print_dupe_fk.Location = new System.Drawing.Point(6, 42);
 			this.cbx_print_dupe_fk.Name = "cbx_print_dupe_fk";
 			this.cbx_print_dupe_fk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe_fk.TabIndex = 79;
@@ -757,7 +757,7 @@ namespace EvviZo
 			//
 			// cbx_print_dupe_nk
 			//
-			this.cbx_print_dupe_nk.Location = new System.Drawing.Point(12, 1945);
+			this.cbx_print_dupe_nk.Location = new System.Drawing.Point(130, 42);
 			this.cbx_print_dupe_nk.Name = "cbx_print_dupe_nk";
 			this.cbx_print_dupe_nk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe_nk.TabIndex = 80;
@@ -765,26 +765,26 @@ namespace EvviZo
 			//
 			// pnl_comment_fk
 			//
-			this.pnl_comment_fk.Location = new System.Drawing.Point(138, 1945);
+			this.pnl_comment_fk.Location = new System.Drawing.Point(12, 1569);
 			this.pnl_comment_fk.Name = "pnl_comment_fk";
-			this.pnl_comment_fk.Size = new System.Drawing.Size(200, 120);
+			this.pnl_comment_fk.Size = new System.Drawing.Size(372, 71);
 			//
 			// lbl_comment_fk
 			//
-			this.lbl_comment_fk.Location = new System.Drawing.Point(344, 1945);
+			this.lbl_comment_fk.Location = new System.Drawing.Point(130, 18);
 			this.lbl_comment_fk.Name = "lbl_comment_fk";
 			this.lbl_comment_fk.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbbx_comment_fk
 			//
-			this.cbbx_comment_fk.Location = new System.Drawing.Point(450, 1945);
+			this.cbbx_comment_fk.Location = new System.Drawing.Point(6, 42);
 			this.cbbx_comment_fk.Name = "cbbx_comment_fk";
 			this.cbbx_comment_fk.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_comment_fk.TabIndex = 83;
 			//
 			// cbx_disp_owner
 			//
-			this.cbx_disp_owner.Location = new System.Drawing.Point(616, 1945);
+			this.cbx_disp_owner.Location = new System.Drawing.Point(390, 1569);
 			this.cbx_disp_owner.Name = "cbx_disp_owner";
 			this.cbx_disp_owner.Size = new System.Drawing.Size(120, 20);
 			this.cbx_disp_owner.TabIndex = 84;
@@ -792,99 +792,99 @@ namespace EvviZo
 			//
 			// gbx_owner
 			//
-			this.gbx_owner.Location = new System.Drawing.Point(12, 2071);
+			this.gbx_owner.Location = new System.Drawing.Point(12, 1646);
 			this.gbx_owner.Name = "gbx_owner";
-			this.gbx_owner.Size = new System.Drawing.Size(200, 120);
+			this.gbx_owner.Size = new System.Drawing.Size(372, 68);
 			this.gbx_owner.TabStop = false;
 			//
 			// Label12
 			//
-			this.Label12.Location = new System.Drawing.Point(218, 2071);
+			this.Label12.Location = new System.Drawing.Point(390, 1646);
 			this.Label12.Name = "Label12";
 			this.Label12.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label11
 			//
-			this.Label11.Location = new System.Drawing.Point(324, 2071);
+			this.Label11.Location = new System.Drawing.Point(496, 1646);
 			this.Label11.Name = "Label11";
 			this.Label11.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label10
 			//
-			this.Label10.Location = new System.Drawing.Point(430, 2071);
+			this.Label10.Location = new System.Drawing.Point(602, 1646);
 			this.Label10.Name = "Label10";
 			this.Label10.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label9
 			//
-			this.Label9.Location = new System.Drawing.Point(536, 2071);
+			this.Label9.Location = new System.Drawing.Point(12, 1720);
 			this.Label9.Name = "Label9";
 			this.Label9.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label8
 			//
-			this.Label8.Location = new System.Drawing.Point(642, 2071);
+			this.Label8.Location = new System.Drawing.Point(118, 1720);
 			this.Label8.Name = "Label8";
 			this.Label8.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label7
 			//
-			this.Label7.Location = new System.Drawing.Point(12, 2197);
+			this.Label7.Location = new System.Drawing.Point(224, 1720);
 			this.Label7.Name = "Label7";
 			this.Label7.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label6
 			//
-			this.Label6.Location = new System.Drawing.Point(118, 2197);
+			this.Label6.Location = new System.Drawing.Point(330, 1720);
 			this.Label6.Name = "Label6";
 			this.Label6.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_owner_tel
 			//
-			this.lbl_owner_tel.Location = new System.Drawing.Point(224, 2197);
+			this.lbl_owner_tel.Location = new System.Drawing.Point(6, 18);
 			this.lbl_owner_tel.Name = "lbl_owner_tel";
 			this.lbl_owner_tel.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_owner_addr
 			//
-			this.lbl_owner_addr.Location = new System.Drawing.Point(330, 2197);
+			this.lbl_owner_addr.Location = new System.Drawing.Point(110, 18);
 			this.lbl_owner_addr.Name = "lbl_owner_addr";
 			this.lbl_owner_addr.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_owner_name_kana
 			//
-			this.lbl_owner_name_kana.Location = new System.Drawing.Point(436, 2197);
+			this.lbl_owner_name_kana.Location = new System.Drawing.Point(214, 18);
 			this.lbl_owner_name_kana.Name = "lbl_owner_name_kana";
 			this.lbl_owner_name_kana.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_owner_name
 			//
-			this.lbl_owner_name.Location = new System.Drawing.Point(542, 2197);
+			this.lbl_owner_name.Location = new System.Drawing.Point(6, 42);
 			this.lbl_owner_name.Name = "lbl_owner_name";
 			this.lbl_owner_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label5
 			//
-			this.Label5.Location = new System.Drawing.Point(648, 2197);
+			this.Label5.Location = new System.Drawing.Point(436, 1720);
 			this.Label5.Name = "Label5";
 			this.Label5.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_prt_setting
 			//
-			this.gbx_prt_setting.Location = new System.Drawing.Point(12, 2223);
+			this.gbx_prt_setting.Location = new System.Drawing.Point(12, 1746);
 			this.gbx_prt_setting.Name = "gbx_prt_setting";
-			this.gbx_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.gbx_prt_setting.Size = new System.Drawing.Size(372, 52);
 			this.gbx_prt_setting.TabStop = false;
 			//
 			// lbl_land
 			//
-			this.lbl_land.Location = new System.Drawing.Point(218, 2223);
+			this.lbl_land.Location = new System.Drawing.Point(390, 1746);
 			this.lbl_land.Name = "lbl_land";
 			this.lbl_land.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_prt_setting
 			//
-			this.btn_prt_setting.Location = new System.Drawing.Point(324, 2223);
+			this.btn_prt_setting.Location = new System.Drawing.Point(6, 18);
 			this.btn_prt_setting.Name = "btn_prt_setting";
 			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
 			this.btn_prt_setting.TabIndex = 100;
@@ -892,62 +892,62 @@ namespace EvviZo
 			//
 			// lbl_paper_name
 			//
-			this.lbl_paper_name.Location = new System.Drawing.Point(418, 2223);
+			this.lbl_paper_name.Location = new System.Drawing.Point(496, 1746);
 			this.lbl_paper_name.Name = "lbl_paper_name";
 			this.lbl_paper_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_prt_name
 			//
-			this.lbl_prt_name.Location = new System.Drawing.Point(524, 2223);
+			this.lbl_prt_name.Location = new System.Drawing.Point(602, 1746);
 			this.lbl_prt_name.Name = "lbl_prt_name";
 			this.lbl_prt_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(630, 2223);
+			this.Label13.Location = new System.Drawing.Point(12, 1804);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(12, 2349);
+			this.Label14.Location = new System.Drawing.Point(118, 1804);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(118, 2349);
+			this.Label15.Location = new System.Drawing.Point(224, 1804);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_msg_prtset_load
 			//
-			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(224, 2349);
+			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(6, 18);
 			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
 			this.lbl_msg_prtset_load.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_msg
 			//
-			this.gbx_msg.Location = new System.Drawing.Point(330, 2349);
+			this.gbx_msg.Location = new System.Drawing.Point(330, 1804);
 			this.gbx_msg.Name = "gbx_msg";
-			this.gbx_msg.Size = new System.Drawing.Size(200, 120);
+			this.gbx_msg.Size = new System.Drawing.Size(372, 44);
 			this.gbx_msg.TabStop = false;
 			//
 			// lbl_msg
 			//
-			this.lbl_msg.Location = new System.Drawing.Point(536, 2349);
+			this.lbl_msg.Location = new System.Drawing.Point(110, 18);
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_print
 			//
-			this.pnl_print.Location = new System.Drawing.Point(12, 2475);
+			this.pnl_print.Location = new System.Drawing.Point(12, 1854);
 			this.pnl_print.Name = "pnl_print";
-			this.pnl_print.Size = new System.Drawing.Size(200, 120);
+			this.pnl_print.Size = new System.Drawing.Size(372, 119);
 			//
 			// btn_preview
 			//
-			this.btn_preview.Location = new System.Drawing.Point(218, 2475);
+			this.btn_preview.Location = new System.Drawing.Point(390, 1854);
 			this.btn_preview.Name = "btn_preview";
 			this.btn_preview.Size = new System.Drawing.Size(88, 28);
 			this.btn_preview.TabIndex = 110;
@@ -956,7 +956,7 @@ namespace EvviZo
 			//
 			// cbx_print_ky_clinic
 			//
-			this.cbx_print_ky_clinic.Location = new System.Drawing.Point(312, 2475);
+			this.cbx_print_ky_clinic.Location = new System.Drawing.Point(6, 66);
 			this.cbx_print_ky_clinic.Name = "cbx_print_ky_clinic";
 			this.cbx_print_ky_clinic.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_ky_clinic.TabIndex = 111;
@@ -964,7 +964,7 @@ namespace EvviZo
 			//
 			// cbx_print_ky_deputy
 			//
-			this.cbx_print_ky_deputy.Location = new System.Drawing.Point(438, 2475);
+			this.cbx_print_ky_deputy.Location = new System.Drawing.Point(6, 18);
 			this.cbx_print_ky_deputy.Name = "cbx_print_ky_deputy";
 			this.cbx_print_ky_deputy.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_ky_deputy.TabIndex = 112;
@@ -972,7 +972,7 @@ namespace EvviZo
 			//
 			// cbx_print_ky_cust
 			//
-			this.cbx_print_ky_cust.Location = new System.Drawing.Point(564, 2475);
+			this.cbx_print_ky_cust.Location = new System.Drawing.Point(130, 66);
 			this.cbx_print_ky_cust.Name = "cbx_print_ky_cust";
 			this.cbx_print_ky_cust.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_ky_cust.TabIndex = 113;
@@ -980,20 +980,20 @@ namespace EvviZo
 			//
 			// pnl_ky_co_hc
 			//
-			this.pnl_ky_co_hc.Location = new System.Drawing.Point(12, 2601);
+			this.pnl_ky_co_hc.Location = new System.Drawing.Point(6, 18);
 			this.pnl_ky_co_hc.Name = "pnl_ky_co_hc";
 			this.pnl_ky_co_hc.Size = new System.Drawing.Size(200, 120);
 			//
 			// gbx_ky_number
 			//
-			this.gbx_ky_number.Location = new System.Drawing.Point(218, 2601);
+			this.gbx_ky_number.Location = new System.Drawing.Point(110, 45);
 			this.gbx_ky_number.Name = "gbx_ky_number";
-			this.gbx_ky_number.Size = new System.Drawing.Size(200, 120);
+			this.gbx_ky_number.Size = new System.Drawing.Size(372, 47);
 			this.gbx_ky_number.TabStop = false;
 			//
 			// rbtn_ky_number_none
 			//
-			this.rbtn_ky_number_none.Location = new System.Drawing.Point(424, 2601);
+			this.rbtn_ky_number_none.Location = new System.Drawing.Point(6, 72);
 			this.rbtn_ky_number_none.Name = "rbtn_ky_number_none";
 			this.rbtn_ky_number_none.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ky_number_none.TabIndex = 116;
@@ -1001,7 +1001,7 @@ namespace EvviZo
 			//
 			// rbtn_ky_number_inject
 			//
-			this.rbtn_ky_number_inject.Location = new System.Drawing.Point(550, 2601);
+			this.rbtn_ky_number_inject.Location = new System.Drawing.Point(130, 72);
 			this.rbtn_ky_number_inject.Name = "rbtn_ky_number_inject";
 			this.rbtn_ky_number_inject.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ky_number_inject.TabIndex = 117;
@@ -1009,7 +1009,7 @@ namespace EvviZo
 			//
 			// rbtn_ky_number_serial
 			//
-			this.rbtn_ky_number_serial.Location = new System.Drawing.Point(676, 2601);
+			this.rbtn_ky_number_serial.Location = new System.Drawing.Point(6, 96);
 			this.rbtn_ky_number_serial.Name = "rbtn_ky_number_serial";
 			this.rbtn_ky_number_serial.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ky_number_serial.TabIndex = 118;
@@ -1017,7 +1017,7 @@ namespace EvviZo
 			//
 			// btn_ky_print_deputy_setting
 			//
-			this.btn_ky_print_deputy_setting.Location = new System.Drawing.Point(12, 2727);
+			this.btn_ky_print_deputy_setting.Location = new System.Drawing.Point(170, 18);
 			this.btn_ky_print_deputy_setting.Name = "btn_ky_print_deputy_setting";
 			this.btn_ky_print_deputy_setting.Size = new System.Drawing.Size(88, 28);
 			this.btn_ky_print_deputy_setting.TabIndex = 119;
@@ -1025,27 +1025,27 @@ namespace EvviZo
 			//
 			// cbbx_ky_print_deputy_setting
 			//
-			this.cbbx_ky_print_deputy_setting.Location = new System.Drawing.Point(106, 2727);
+			this.cbbx_ky_print_deputy_setting.Location = new System.Drawing.Point(6, 50);
 			this.cbbx_ky_print_deputy_setting.Name = "cbbx_ky_print_deputy_setting";
 			this.cbbx_ky_print_deputy_setting.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_ky_print_deputy_setting.TabIndex = 120;
 			//
 			// pnl_print_ky_deputy
 			//
-			this.pnl_print_ky_deputy.Location = new System.Drawing.Point(272, 2727);
+			this.pnl_print_ky_deputy.Location = new System.Drawing.Point(6, 90);
 			this.pnl_print_ky_deputy.Name = "pnl_print_ky_deputy";
-			this.pnl_print_ky_deputy.Size = new System.Drawing.Size(200, 120);
+			this.pnl_print_ky_deputy.Size = new System.Drawing.Size(372, 44);
 			//
 			// tbx_comment_va_abt
 			//
-			this.tbx_comment_va_abt.Location = new System.Drawing.Point(478, 2727);
+			this.tbx_comment_va_abt.Location = new System.Drawing.Point(6, 18);
 			this.tbx_comment_va_abt.Name = "tbx_comment_va_abt";
 			this.tbx_comment_va_abt.Size = new System.Drawing.Size(160, 23);
 			this.tbx_comment_va_abt.TabIndex = 122;
 			//
 			// cbx_comment_va_abt
 			//
-			this.cbx_comment_va_abt.Location = new System.Drawing.Point(644, 2727);
+			this.cbx_comment_va_abt.Location = new System.Drawing.Point(170, 18);
 			this.cbx_comment_va_abt.Name = "cbx_comment_va_abt";
 			this.cbx_comment_va_abt.Size = new System.Drawing.Size(120, 20);
 			this.cbx_comment_va_abt.TabIndex = 123;
@@ -1053,34 +1053,34 @@ namespace EvviZo
 			//
 			// pnl_comment_va_abt
 			//
-			this.pnl_comment_va_abt.Location = new System.Drawing.Point(12, 2853);
+			this.pnl_comment_va_abt.Location = new System.Drawing.Point(12, 1979);
 			this.pnl_comment_va_abt.Name = "pnl_comment_va_abt";
-			this.pnl_comment_va_abt.Size = new System.Drawing.Size(200, 120);
+			this.pnl_comment_va_abt.Size = new System.Drawing.Size(372, 74);
 			//
 			// cbbx_comment_va_abt
 			//
-			this.cbbx_comment_va_abt.Location = new System.Drawing.Point(218, 2853);
+			this.cbbx_comment_va_abt.Location = new System.Drawing.Point(6, 45);
 			this.cbbx_comment_va_abt.Name = "cbbx_comment_va_abt";
 			this.cbbx_comment_va_abt.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_comment_va_abt.TabIndex = 125;
 			//
 			// tbx_comment_nk
 			//
-			this.tbx_comment_nk.Location = new System.Drawing.Point(384, 2853);
+			this.tbx_comment_nk.Location = new System.Drawing.Point(170, 42);
 			this.tbx_comment_nk.Name = "tbx_comment_nk";
 			this.tbx_comment_nk.Size = new System.Drawing.Size(160, 23);
 			this.tbx_comment_nk.TabIndex = 126;
 			//
 			// tbx_comment_fk
 			//
-			this.tbx_comment_fk.Location = new System.Drawing.Point(550, 2853);
+			this.tbx_comment_fk.Location = new System.Drawing.Point(170, 42);
 			this.tbx_comment_fk.Name = "tbx_comment_fk";
 			this.tbx_comment_fk.Size = new System.Drawing.Size(160, 23);
 			this.tbx_comment_fk.TabIndex = 127;
 			//
 			// cbx_ky_print_another_format
 			//
-			this.cbx_ky_print_another_format.Location = new System.Drawing.Point(12, 2979);
+			this.cbx_ky_print_another_format.Location = new System.Drawing.Point(170, 50);
 			this.cbx_ky_print_another_format.Name = "cbx_ky_print_another_format";
 			this.cbx_ky_print_another_format.Size = new System.Drawing.Size(120, 20);
 			this.cbx_ky_print_another_format.TabIndex = 128;
@@ -1088,13 +1088,13 @@ namespace EvviZo
 			//
 			// lbl_ky_print_another_format_msg
 			//
-			this.lbl_ky_print_another_format_msg.Location = new System.Drawing.Point(138, 2979);
+			this.lbl_ky_print_another_format_msg.Location = new System.Drawing.Point(6, 77);
 			this.lbl_ky_print_another_format_msg.Name = "lbl_ky_print_another_format_msg";
 			this.lbl_ky_print_another_format_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_ky_print_another_format
 			//
-			this.btn_ky_print_another_format.Location = new System.Drawing.Point(244, 2979);
+			this.btn_ky_print_another_format.Location = new System.Drawing.Point(110, 77);
 			this.btn_ky_print_another_format.Name = "btn_ky_print_another_format";
 			this.btn_ky_print_another_format.Size = new System.Drawing.Size(88, 28);
 			this.btn_ky_print_another_format.TabIndex = 130;
@@ -1104,50 +1104,68 @@ namespace EvviZo
 			this.TabControl1.Controls.Add(this.TabPage3);
 			this.TabControl1.Controls.Add(this.TabPage4);
 			this.TabControl1.Controls.Add(this.TabPage5);
+			this.pnl_comment_fk.Controls.Add(this.cbx_comment_fk);
+			this.pnl_comment_nk.Controls.Add(this.cbx_comment_nk);
+			this.pnl_comment_nk.Controls.Add(this.lbl_comment_nk);
+			this.pnl_comment_nk.Controls.Add(this.cbbx_comment_nk);
+			this.gbx_ky_number.Controls.Add(this.pnl_ky_number);
+			this.pnl_ky_number.Controls.Add(this.tbx_ky_number);
+			this.pnl_ky_number.Controls.Add(this.lbl_ky_number_cap);
+			this.pnl_ky_number.Controls.Add(this.lbl_ky_number_msg);
+			this.gbx_pet_va.Controls.Add(this.lbl_pet_va);
+			this.gbx_pet_fi.Controls.Add(this.lbl_pet_fi);
+			this.gbx_pet_fk.Controls.Add(this.lbl_pet_fk);
+			this.gbx_pet_nk.Controls.Add(this.lbl_pet_nk);
+			this.pnl_print.Controls.Add(this.cbx_print_dupe_va);
+			this.pnl_print.Controls.Add(this.cbx_print_dupe_fi);
+			this.pnl_print.Controls.Add(this.cbx_print_dupe_fk);
+			this.pnl_print.Controls.Add(this.cbx_print_dupe_nk);
+			this.pnl_comment_fk.Controls.Add(this.lbl_comment_fk);
+			this.pnl_comment_fk.Controls.Add(this.cbbx_comment_fk);
+			this.gbx_owner.Controls.Add(this.lbl_owner_tel);
+			this.gbx_owner.Controls.Add(this.lbl_owner_addr);
+			this.gbx_owner.Controls.Add(this.lbl_owner_name_kana);
+			this.gbx_owner.Controls.Add(this.lbl_owner_name);
+			this.gbx_prt_setting.Controls.Add(this.btn_prt_setting);
+			this.gbx_msg.Controls.Add(this.lbl_msg_prtset_load);
+			this.gbx_msg.Controls.Add(this.lbl_msg);
+			this.pnl_print.Controls.Add(this.cbx_print_ky_clinic);
+			this.pnl_print_ky_deputy.Controls.Add(this.cbx_print_ky_deputy);
+			this.pnl_print.Controls.Add(this.cbx_print_ky_cust);
+			this.pnl_ky.Controls.Add(this.pnl_ky_co_hc);
+			this.pnl_ky_number.Controls.Add(this.gbx_ky_number);
+			this.pnl_ky_number.Controls.Add(this.rbtn_ky_number_none);
+			this.pnl_ky_number.Controls.Add(this.rbtn_ky_number_inject);
+			this.pnl_ky_number.Controls.Add(this.rbtn_ky_number_serial);
+			this.pnl_ky.Controls.Add(this.btn_ky_print_deputy_setting);
+			this.pnl_ky.Controls.Add(this.cbbx_ky_print_deputy_setting);
+			this.pnl_print.Controls.Add(this.pnl_print_ky_deputy);
+			this.pnl_comment_va_abt.Controls.Add(this.tbx_comment_va_abt);
+			this.pnl_comment_va_abt.Controls.Add(this.cbx_comment_va_abt);
+			this.pnl_comment_va_abt.Controls.Add(this.cbbx_comment_va_abt);
+			this.pnl_comment_nk.Controls.Add(this.tbx_comment_nk);
+			this.pnl_comment_fk.Controls.Add(this.tbx_comment_fk);
+			this.pnl_ky.Controls.Add(this.cbx_ky_print_another_format);
+			this.pnl_ky.Controls.Add(this.lbl_ky_print_another_format_msg);
+			this.pnl_ky.Controls.Add(this.btn_ky_print_another_format);
 			//
 			// FormPrintSettingCertificate
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 3019);
-			this.Controls.Add(this.btn_ky_print_another_format);
-			this.Controls.Add(this.lbl_ky_print_another_format_msg);
-			this.Controls.Add(this.cbx_ky_print_another_format);
-			this.Controls.Add(this.tbx_comment_fk);
-			this.Controls.Add(this.tbx_comment_nk);
-			this.Controls.Add(this.cbbx_comment_va_abt);
+			this.ClientSize = new System.Drawing.Size(820, 2065);
 			this.Controls.Add(this.pnl_comment_va_abt);
-			this.Controls.Add(this.cbx_comment_va_abt);
-			this.Controls.Add(this.tbx_comment_va_abt);
-			this.Controls.Add(this.pnl_print_ky_deputy);
-			this.Controls.Add(this.cbbx_ky_print_deputy_setting);
-			this.Controls.Add(this.btn_ky_print_deputy_setting);
-			this.Controls.Add(this.rbtn_ky_number_serial);
-			this.Controls.Add(this.rbtn_ky_number_inject);
-			this.Controls.Add(this.rbtn_ky_number_none);
-			this.Controls.Add(this.gbx_ky_number);
-			this.Controls.Add(this.pnl_ky_co_hc);
-			this.Controls.Add(this.cbx_print_ky_cust);
-			this.Controls.Add(this.cbx_print_ky_deputy);
-			this.Controls.Add(this.cbx_print_ky_clinic);
 			this.Controls.Add(this.btn_preview);
 			this.Controls.Add(this.pnl_print);
-			this.Controls.Add(this.lbl_msg);
 			this.Controls.Add(this.gbx_msg);
-			this.Controls.Add(this.lbl_msg_prtset_load);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.Label14);
 			this.Controls.Add(this.Label13);
 			this.Controls.Add(this.lbl_prt_name);
 			this.Controls.Add(this.lbl_paper_name);
-			this.Controls.Add(this.btn_prt_setting);
 			this.Controls.Add(this.lbl_land);
 			this.Controls.Add(this.gbx_prt_setting);
 			this.Controls.Add(this.Label5);
-			this.Controls.Add(this.lbl_owner_name);
-			this.Controls.Add(this.lbl_owner_name_kana);
-			this.Controls.Add(this.lbl_owner_addr);
-			this.Controls.Add(this.lbl_owner_tel);
 			this.Controls.Add(this.Label6);
 			this.Controls.Add(this.Label7);
 			this.Controls.Add(this.Label8);
@@ -1157,47 +1175,31 @@ namespace EvviZo
 			this.Controls.Add(this.Label12);
 			this.Controls.Add(this.gbx_owner);
 			this.Controls.Add(this.cbx_disp_owner);
-			this.Controls.Add(this.cbbx_comment_fk);
-			this.Controls.Add(this.lbl_comment_fk);
 			this.Controls.Add(this.pnl_comment_fk);
-			this.Controls.Add(this.cbx_print_dupe_nk);
-			this.Controls.Add(this.cbx_print_dupe_fk);
-			this.Controls.Add(this.cbx_print_dupe_fi);
-			this.Controls.Add(this.cbx_print_dupe_va);
 			this.Controls.Add(this.rbtn_pet_birth_nk);
 			this.Controls.Add(this.cbx_pet_chan_nk);
-			this.Controls.Add(this.lbl_pet_nk);
 			this.Controls.Add(this.rbtn_pet_age_nk);
 			this.Controls.Add(this.gbx_pet_nk);
 			this.Controls.Add(this.rbtn_pet_birth_fk);
 			this.Controls.Add(this.cbx_pet_chan_fk);
-			this.Controls.Add(this.lbl_pet_fk);
 			this.Controls.Add(this.rbtn_pet_age_fk);
 			this.Controls.Add(this.gbx_pet_fk);
 			this.Controls.Add(this.rbtn_pet_birth_fi);
 			this.Controls.Add(this.cbx_pet_chan_fi);
-			this.Controls.Add(this.lbl_pet_fi);
 			this.Controls.Add(this.rbtn_pet_age_fi);
 			this.Controls.Add(this.gbx_pet_fi);
 			this.Controls.Add(this.rbtn_pet_birth_va);
 			this.Controls.Add(this.cbx_pet_chan_va);
-			this.Controls.Add(this.lbl_pet_va);
 			this.Controls.Add(this.rbtn_pet_age_va);
 			this.Controls.Add(this.gbx_pet_va);
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.cbbx_co_hc);
 			this.Controls.Add(this.Label3);
-			this.Controls.Add(this.lbl_ky_number_msg);
-			this.Controls.Add(this.lbl_ky_number_cap);
-			this.Controls.Add(this.tbx_ky_number);
-			this.Controls.Add(this.pnl_ky_number);
 			this.Controls.Add(this.cbx_job_title_nk);
 			this.Controls.Add(this.cbx_job_title_fk);
 			this.Controls.Add(this.cbx_job_title_ky);
 			this.Controls.Add(this.cbx_job_title_fi);
 			this.Controls.Add(this.cbx_job_title_va);
-			this.Controls.Add(this.cbbx_comment_nk);
-			this.Controls.Add(this.lbl_comment_nk);
 			this.Controls.Add(this.pnl_comment_nk);
 			this.Controls.Add(this.rbtn_6month);
 			this.Controls.Add(this.rbtn_12month);
@@ -1221,8 +1223,6 @@ namespace EvviZo
 			this.Controls.Add(this.rbtn_attending_fi);
 			this.Controls.Add(this.gbx_rep_fi);
 			this.Controls.Add(this.pnl_fi);
-			this.Controls.Add(this.cbx_comment_nk);
-			this.Controls.Add(this.cbx_comment_fk);
 			this.Controls.Add(this.cbx_injection_no_ky);
 			this.Controls.Add(this.cbx_license_no_ky);
 			this.Controls.Add(this.rbtn_director_va);
@@ -1275,6 +1275,134 @@ namespace EvviZo
 			this.pnl_print_ky_deputy.ResumeLayout(false);
 			this.pnl_comment_va_abt.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void rbtn_pet_age_va_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_birth_va_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_age_fi_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_birth_fi_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_age_fk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_birth_fk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_age_nk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_pet_birth_nk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_comment_fk_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_disp_owner_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_prt_setting_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_preview_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_next_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_ky_number_none_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_ky_number_inject_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_ky_number_serial_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ky_print_deputy_setting_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_ky_print_deputy_setting_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_comment_va_abt_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_comment_va_abt_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_ky_print_another_format_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_ky_print_another_format_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ky_print_another_format_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void FormPrintSettingCertificate_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void FormPrintSettingCertificate_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_director_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_attending_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void m_frmpreview_Shown(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_comment_fk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_comment_nk_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void cbbx_comment_nk_SelectedIndexChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_ky_number_Leave(object sender, EventArgs e)
+		{
 		}
 	}
 }

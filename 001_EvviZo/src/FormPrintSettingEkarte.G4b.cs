@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -87,7 +88,7 @@ namespace EvviZo
 			//
 			// btn_print
 			//
-			this.btn_print.Location = new System.Drawing.Point(518, 12);
+			this.btn_print.Location = new System.Drawing.Point(6, 18);
 			this.btn_print.Name = "btn_print";
 			this.btn_print.Size = new System.Drawing.Size(88, 28);
 			this.btn_print.TabIndex = 3;
@@ -96,7 +97,7 @@ namespace EvviZo
 			//
 			// btn_preview
 			//
-			this.btn_preview.Location = new System.Drawing.Point(612, 12);
+			this.btn_preview.Location = new System.Drawing.Point(518, 12);
 			this.btn_preview.Name = "btn_preview";
 			this.btn_preview.Size = new System.Drawing.Size(88, 28);
 			this.btn_preview.TabIndex = 4;
@@ -107,37 +108,37 @@ namespace EvviZo
 			//
 			this.pnl_print.Location = new System.Drawing.Point(12, 138);
 			this.pnl_print.Name = "pnl_print";
-			this.pnl_print.Size = new System.Drawing.Size(200, 120);
+			this.pnl_print.Size = new System.Drawing.Size(372, 79);
 			//
 			// gbx_msg
 			//
-			this.gbx_msg.Location = new System.Drawing.Point(218, 138);
+			this.gbx_msg.Location = new System.Drawing.Point(390, 138);
 			this.gbx_msg.Name = "gbx_msg";
-			this.gbx_msg.Size = new System.Drawing.Size(200, 120);
+			this.gbx_msg.Size = new System.Drawing.Size(372, 44);
 			this.gbx_msg.TabStop = false;
 			//
 			// lbl_msg
 			//
-			this.lbl_msg.Location = new System.Drawing.Point(424, 138);
+			this.lbl_msg.Location = new System.Drawing.Point(6, 18);
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_prt_setting
 			//
-			this.gbx_prt_setting.Location = new System.Drawing.Point(530, 138);
+			this.gbx_prt_setting.Location = new System.Drawing.Point(12, 223);
 			this.gbx_prt_setting.Name = "gbx_prt_setting";
-			this.gbx_prt_setting.Size = new System.Drawing.Size(200, 120);
+			this.gbx_prt_setting.Size = new System.Drawing.Size(372, 52);
 			this.gbx_prt_setting.TabStop = false;
 			//
 			// lbl_land
 			//
-			this.lbl_land.Location = new System.Drawing.Point(12, 264);
+			this.lbl_land.Location = new System.Drawing.Point(390, 223);
 			this.lbl_land.Name = "lbl_land";
 			this.lbl_land.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_prt_setting
 			//
-			this.btn_prt_setting.Location = new System.Drawing.Point(118, 264);
+			this.btn_prt_setting.Location = new System.Drawing.Point(6, 18);
 			this.btn_prt_setting.Name = "btn_prt_setting";
 			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
 			this.btn_prt_setting.TabIndex = 10;
@@ -145,43 +146,43 @@ namespace EvviZo
 			//
 			// lbl_paper_name
 			//
-			this.lbl_paper_name.Location = new System.Drawing.Point(212, 264);
+			this.lbl_paper_name.Location = new System.Drawing.Point(496, 223);
 			this.lbl_paper_name.Name = "lbl_paper_name";
 			this.lbl_paper_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_prt_name
 			//
-			this.lbl_prt_name.Location = new System.Drawing.Point(318, 264);
+			this.lbl_prt_name.Location = new System.Drawing.Point(602, 223);
 			this.lbl_prt_name.Name = "lbl_prt_name";
 			this.lbl_prt_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(424, 264);
+			this.Label13.Location = new System.Drawing.Point(12, 281);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(530, 264);
+			this.Label14.Location = new System.Drawing.Point(118, 281);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(636, 264);
+			this.Label15.Location = new System.Drawing.Point(224, 281);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_msg_prtset_load
 			//
-			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(12, 298);
+			this.lbl_msg_prtset_load.Location = new System.Drawing.Point(110, 18);
 			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
 			this.lbl_msg_prtset_load.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbx_print_dupe
 			//
-			this.cbx_print_dupe.Location = new System.Drawing.Point(118, 298);
+			this.cbx_print_dupe.Location = new System.Drawing.Point(98, 18);
 			this.cbx_print_dupe.Name = "cbx_print_dupe";
 			this.cbx_print_dupe.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe.TabIndex = 17;
@@ -189,21 +190,21 @@ namespace EvviZo
 			//
 			// gbx_comment
 			//
-			this.gbx_comment.Location = new System.Drawing.Point(244, 298);
+			this.gbx_comment.Location = new System.Drawing.Point(330, 281);
 			this.gbx_comment.Name = "gbx_comment";
-			this.gbx_comment.Size = new System.Drawing.Size(200, 120);
+			this.gbx_comment.Size = new System.Drawing.Size(372, 47);
 			this.gbx_comment.TabStop = false;
 			//
 			// tbx_comment
 			//
-			this.tbx_comment.Location = new System.Drawing.Point(450, 298);
+			this.tbx_comment.Location = new System.Drawing.Point(6, 18);
 			this.tbx_comment.Name = "tbx_comment";
 			this.tbx_comment.Size = new System.Drawing.Size(160, 23);
 			this.tbx_comment.TabIndex = 19;
 			//
 			// cbx_print_comment
 			//
-			this.cbx_print_comment.Location = new System.Drawing.Point(616, 298);
+			this.cbx_print_comment.Location = new System.Drawing.Point(222, 18);
 			this.cbx_print_comment.Name = "cbx_print_comment";
 			this.cbx_print_comment.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_comment.TabIndex = 20;
@@ -211,41 +212,41 @@ namespace EvviZo
 			//
 			// cbbx_comment_title
 			//
-			this.cbbx_comment_title.Location = new System.Drawing.Point(12, 424);
+			this.cbbx_comment_title.Location = new System.Drawing.Point(170, 18);
 			this.cbbx_comment_title.Name = "cbbx_comment_title";
 			this.cbbx_comment_title.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_comment_title.TabIndex = 21;
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(178, 424);
+			this.Label4.Location = new System.Drawing.Point(12, 334);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// cbbx_sheettype
 			//
-			this.cbbx_sheettype.Location = new System.Drawing.Point(284, 424);
+			this.cbbx_sheettype.Location = new System.Drawing.Point(118, 334);
 			this.cbbx_sheettype.Name = "cbbx_sheettype";
 			this.cbbx_sheettype.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_sheettype.TabIndex = 23;
 			//
 			// GroupBox1
 			//
-			this.GroupBox1.Location = new System.Drawing.Point(450, 424);
+			this.GroupBox1.Location = new System.Drawing.Point(284, 334);
 			this.GroupBox1.Name = "GroupBox1";
 			this.GroupBox1.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox1.TabStop = false;
 			//
 			// tbx_print_ps_caution
 			//
-			this.tbx_print_ps_caution.Location = new System.Drawing.Point(12, 550);
+			this.tbx_print_ps_caution.Location = new System.Drawing.Point(6, 50);
 			this.tbx_print_ps_caution.Name = "tbx_print_ps_caution";
 			this.tbx_print_ps_caution.Size = new System.Drawing.Size(160, 23);
 			this.tbx_print_ps_caution.TabIndex = 25;
 			//
 			// cbx_print_ps_caution
 			//
-			this.cbx_print_ps_caution.Location = new System.Drawing.Point(178, 550);
+			this.cbx_print_ps_caution.Location = new System.Drawing.Point(170, 50);
 			this.cbx_print_ps_caution.Name = "cbx_print_ps_caution";
 			this.cbx_print_ps_caution.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_ps_caution.TabIndex = 26;
@@ -253,55 +254,55 @@ namespace EvviZo
 			//
 			// ComboBox1
 			//
-			this.ComboBox1.Location = new System.Drawing.Point(304, 550);
+			this.ComboBox1.Location = new System.Drawing.Point(490, 334);
 			this.ComboBox1.Name = "ComboBox1";
 			this.ComboBox1.Size = new System.Drawing.Size(160, 23);
 			this.ComboBox1.TabIndex = 27;
 			//
 			// Label1
 			//
-			this.Label1.Location = new System.Drawing.Point(470, 550);
+			this.Label1.Location = new System.Drawing.Point(656, 334);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label2
 			//
-			this.Label2.Location = new System.Drawing.Point(576, 550);
+			this.Label2.Location = new System.Drawing.Point(12, 460);
 			this.Label2.Name = "Label2";
 			this.Label2.Size = new System.Drawing.Size(100, 20);
+			this.pnl_print.Controls.Add(this.btn_print);
+			this.gbx_msg.Controls.Add(this.lbl_msg);
+			this.gbx_prt_setting.Controls.Add(this.btn_prt_setting);
+			this.gbx_msg.Controls.Add(this.lbl_msg_prtset_load);
+			this.pnl_print.Controls.Add(this.cbx_print_dupe);
+			this.gbx_comment.Controls.Add(this.tbx_comment);
+			this.pnl_print.Controls.Add(this.cbx_print_comment);
+			this.gbx_comment.Controls.Add(this.cbbx_comment_title);
+			this.pnl_print.Controls.Add(this.tbx_print_ps_caution);
+			this.pnl_print.Controls.Add(this.cbx_print_ps_caution);
 			//
 			// FormPrintSettingEkarte
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 585);
+			this.ClientSize = new System.Drawing.Size(820, 492);
 			this.Controls.Add(this.Label2);
 			this.Controls.Add(this.Label1);
 			this.Controls.Add(this.ComboBox1);
-			this.Controls.Add(this.cbx_print_ps_caution);
-			this.Controls.Add(this.tbx_print_ps_caution);
 			this.Controls.Add(this.GroupBox1);
 			this.Controls.Add(this.cbbx_sheettype);
 			this.Controls.Add(this.Label4);
-			this.Controls.Add(this.cbbx_comment_title);
-			this.Controls.Add(this.cbx_print_comment);
-			this.Controls.Add(this.tbx_comment);
 			this.Controls.Add(this.gbx_comment);
-			this.Controls.Add(this.cbx_print_dupe);
-			this.Controls.Add(this.lbl_msg_prtset_load);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.Label14);
 			this.Controls.Add(this.Label13);
 			this.Controls.Add(this.lbl_prt_name);
 			this.Controls.Add(this.lbl_paper_name);
-			this.Controls.Add(this.btn_prt_setting);
 			this.Controls.Add(this.lbl_land);
 			this.Controls.Add(this.gbx_prt_setting);
-			this.Controls.Add(this.lbl_msg);
 			this.Controls.Add(this.gbx_msg);
 			this.Controls.Add(this.pnl_print);
 			this.Controls.Add(this.btn_preview);
-			this.Controls.Add(this.btn_print);
 			this.Controls.Add(this.btn_cancel);
 			this.Controls.Add(this.Panel2);
 			this.Controls.Add(this.Panel1);
@@ -318,6 +319,42 @@ namespace EvviZo
 			this.gbx_comment.ResumeLayout(false);
 			this.GroupBox1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void ei(object sender, EventArgs e)
+		{
+		}
+
+		private void em(object sender, EventArgs e)
+		{
+		}
+
+		private void eu(object sender, EventArgs e)
+		{
+		}
+
+		private void el(object sender, EventArgs e)
+		{
+		}
+
+		private void Nl(object sender, EventArgs e)
+		{
+		}
+
+		private void Nu(object sender, EventArgs e)
+		{
+		}
+
+		private void Nm(object sender, EventArgs e)
+		{
+		}
+
+		private void N4(object sender, EventArgs e)
+		{
+		}
+
+		private void Ni(object sender, EventArgs e)
+		{
 		}
 	}
 }

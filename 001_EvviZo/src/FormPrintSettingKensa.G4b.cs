@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using Microsoft.VisualBasic;
 using System.Windows.Forms;
@@ -104,6 +107,14 @@ namespace EvviZo
 			this.pnl_kn_history.ResumeLayout(false);
 			this.gbx_typical.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_next_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void Form_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,5 @@
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic;
 using System.Diagnostics;
 using System.Windows.Forms;
@@ -52,12 +54,12 @@ namespace EvviZo
 			//
 			this.gbx_attending.Location = new System.Drawing.Point(406, 12);
 			this.gbx_attending.Name = "gbx_attending";
-			this.gbx_attending.Size = new System.Drawing.Size(200, 120);
+			this.gbx_attending.Size = new System.Drawing.Size(372, 47);
 			this.gbx_attending.TabStop = false;
 			//
 			// cbx_job_title
 			//
-			this.cbx_job_title.Location = new System.Drawing.Point(612, 12);
+			this.cbx_job_title.Location = new System.Drawing.Point(12, 138);
 			this.cbx_job_title.Name = "cbx_job_title";
 			this.cbx_job_title.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title.TabIndex = 4;
@@ -65,7 +67,7 @@ namespace EvviZo
 			//
 			// rbtn_attending
 			//
-			this.rbtn_attending.Location = new System.Drawing.Point(12, 138);
+			this.rbtn_attending.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_attending.Name = "rbtn_attending";
 			this.rbtn_attending.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending.TabIndex = 5;
@@ -81,28 +83,28 @@ namespace EvviZo
 			//
 			// cbbx_attending
 			//
-			this.cbbx_attending.Location = new System.Drawing.Point(264, 138);
+			this.cbbx_attending.Location = new System.Drawing.Point(130, 18);
 			this.cbbx_attending.Name = "cbbx_attending";
 			this.cbbx_attending.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_attending.TabIndex = 7;
 			//
 			// cbx_print_dupe
 			//
-			this.cbx_print_dupe.Location = new System.Drawing.Point(430, 138);
+			this.cbx_print_dupe.Location = new System.Drawing.Point(264, 138);
 			this.cbx_print_dupe.Name = "cbx_print_dupe";
 			this.cbx_print_dupe.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe.TabIndex = 8;
 			this.cbx_print_dupe.UseVisualStyleBackColor = true;
+			this.gbx_attending.Controls.Add(this.rbtn_attending);
+			this.gbx_attending.Controls.Add(this.cbbx_attending);
 			//
 			// FormPrintSettingKensaGraph
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 173);
+			this.ClientSize = new System.Drawing.Size(820, 170);
 			this.Controls.Add(this.cbx_print_dupe);
-			this.Controls.Add(this.cbbx_attending);
 			this.Controls.Add(this.rbtn_director);
-			this.Controls.Add(this.rbtn_attending);
 			this.Controls.Add(this.cbx_job_title);
 			this.Controls.Add(this.gbx_attending);
 			this.Controls.Add(this.btn_cancel);
@@ -116,6 +118,18 @@ namespace EvviZo
 			this.pnl_kn_history.ResumeLayout(false);
 			this.gbx_attending.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_next_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void cbx_job_title_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void FormPrintSettingKensaGraph_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

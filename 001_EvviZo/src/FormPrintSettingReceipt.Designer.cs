@@ -2,8 +2,6 @@ using Microsoft.VisualBasic;
 using System.Diagnostics;
  using System.Windows.Forms;
 
-using MvbFrame;
-using MvbControls;
 
 namespace EvviZo
 {
@@ -21,7 +19,7 @@ namespace EvviZo
             base.Dispose(disposing);
         }
         #region コードジェネレータ
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Button btn_next {
             get { return _btn_next; }
             set {
@@ -35,7 +33,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.Button _btn_next;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Button btn_cancel {
             get { return _btn_cancel; }
             set {
@@ -49,43 +47,43 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.Button _btn_cancel;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_spec {
             get { return _pnl_spec; }
             set { _pnl_spec = value; }
         }
         private System.Windows.Forms.Panel _pnl_spec;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Label Label1 {
             get { return _Label1; }
             set { _Label1 = value; }
         }
         private System.Windows.Forms.Label _Label1;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.ComboBox cbbx_sheettype {
             get { return _cbbx_sheettype; }
             set { _cbbx_sheettype = value; }
         }
         private System.Windows.Forms.ComboBox _cbbx_sheettype;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.CheckBox cbx_copies {
             get { return _cbx_copies; }
             set { _cbx_copies = value; }
         }
         private System.Windows.Forms.CheckBox _cbx_copies;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_receipt_no {
             get { return _pnl_receipt_no; }
             set { _pnl_receipt_no = value; }
         }
         private System.Windows.Forms.Panel _pnl_receipt_no;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Label Label2 {
             get { return _Label2; }
             set { _Label2 = value; }
         }
         private System.Windows.Forms.Label _Label2;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.TextBox tbx_receipt_no {
             get { return _tbx_receipt_no; }
             set {
@@ -99,25 +97,25 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.TextBox _tbx_receipt_no;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_deposit_withdrawal {
             get { return _pnl_deposit_withdrawal; }
             set { _pnl_deposit_withdrawal = value; }
         }
         private System.Windows.Forms.Panel _pnl_deposit_withdrawal;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_proviso {
             get { return _pnl_proviso; }
             set { _pnl_proviso = value; }
         }
         private System.Windows.Forms.Panel _pnl_proviso;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Label Label3 {
             get { return _Label3; }
             set { _Label3 = value; }
         }
         private System.Windows.Forms.Label _Label3;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.ComboBox cbbx_receipt_proviso {
             get { return _cbbx_receipt_proviso; }
             set {
@@ -131,7 +129,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.ComboBox _cbbx_receipt_proviso;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_normal {
             get { return _pnl_normal; }
             set { _pnl_normal = value; }

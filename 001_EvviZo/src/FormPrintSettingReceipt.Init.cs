@@ -2,8 +2,6 @@ using System.Drawing;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using System.Diagnostics;
-using MvbFrame;
-using MvbControls;
 using System;
 using EvviZo;
 

@@ -3,8 +3,6 @@ using Microsoft.VisualBasic;
 using System.Windows.Forms;
 
 
-using MvbFrame;
-using MvbControls;
 using EvviZo;
 
 namespace EvviZo

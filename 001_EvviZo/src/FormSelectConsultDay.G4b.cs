@@ -1,3 +1,6 @@
+using System.Collections.Generic;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic;
 using System;
 using System.ComponentModel;
@@ -65,6 +68,22 @@ namespace EvviZo
 			this.Name = "FormSelectConsultDay";
 			this.PanelEx1.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void pkscal_DateDoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void pkscal_DateChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void FormSelectConsultDay_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ok_Click(object sender, EventArgs e)
+		{
 		}
 	}
 }

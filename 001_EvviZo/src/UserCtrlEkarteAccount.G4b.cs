@@ -145,141 +145,141 @@ namespace EvviZo
 			//
 			// pbx_discount_by_pet
 			//
-			this.pbx_discount_by_pet.Location = new System.Drawing.Point(118, 12);
+			this.pbx_discount_by_pet.Location = new System.Drawing.Point(6, 18);
 			this.pbx_discount_by_pet.Name = "pbx_discount_by_pet";
 			this.pbx_discount_by_pet.Size = new System.Drawing.Size(100, 100);
 			this.pbx_discount_by_pet.TabStop = false;
 			//
 			// gbx_ins
 			//
-			this.gbx_ins.Location = new System.Drawing.Point(224, 12);
+			this.gbx_ins.Location = new System.Drawing.Point(118, 12);
 			this.gbx_ins.Name = "gbx_ins";
-			this.gbx_ins.Size = new System.Drawing.Size(200, 120);
+			this.gbx_ins.Size = new System.Drawing.Size(372, 68);
 			this.gbx_ins.TabStop = false;
 			//
 			// lbl_ins_msg
 			//
-			this.lbl_ins_msg.Location = new System.Drawing.Point(430, 12);
+			this.lbl_ins_msg.Location = new System.Drawing.Point(6, 18);
 			this.lbl_ins_msg.Name = "lbl_ins_msg";
 			this.lbl_ins_msg.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ins_limitdate
 			//
-			this.lbl_ins_limitdate.Location = new System.Drawing.Point(536, 12);
+			this.lbl_ins_limitdate.Location = new System.Drawing.Point(110, 18);
 			this.lbl_ins_limitdate.Name = "lbl_ins_limitdate";
 			this.lbl_ins_limitdate.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label1
 			//
-			this.Label1.Location = new System.Drawing.Point(642, 12);
+			this.Label1.Location = new System.Drawing.Point(496, 12);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ins_no
 			//
-			this.lbl_ins_no.Location = new System.Drawing.Point(12, 138);
+			this.lbl_ins_no.Location = new System.Drawing.Point(214, 18);
 			this.lbl_ins_no.Name = "lbl_ins_no";
 			this.lbl_ins_no.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label2
 			//
-			this.Label2.Location = new System.Drawing.Point(118, 138);
+			this.Label2.Location = new System.Drawing.Point(602, 12);
 			this.Label2.Name = "Label2";
 			this.Label2.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_ins_corpname
 			//
-			this.lbl_ins_corpname.Location = new System.Drawing.Point(224, 138);
+			this.lbl_ins_corpname.Location = new System.Drawing.Point(6, 42);
 			this.lbl_ins_corpname.Name = "lbl_ins_corpname";
 			this.lbl_ins_corpname.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(330, 138);
+			this.Label15.Location = new System.Drawing.Point(12, 86);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label6
 			//
-			this.Label6.Location = new System.Drawing.Point(436, 138);
+			this.Label6.Location = new System.Drawing.Point(118, 86);
 			this.Label6.Name = "Label6";
 			this.Label6.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label12
 			//
-			this.Label12.Location = new System.Drawing.Point(542, 138);
+			this.Label12.Location = new System.Drawing.Point(224, 86);
 			this.Label12.Name = "Label12";
 			this.Label12.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(648, 138);
+			this.Label13.Location = new System.Drawing.Point(330, 86);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_consult_date
 			//
-			this.lbl_consult_date.Location = new System.Drawing.Point(12, 164);
+			this.lbl_consult_date.Location = new System.Drawing.Point(436, 86);
 			this.lbl_consult_date.Name = "lbl_consult_date";
 			this.lbl_consult_date.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_vet_name
 			//
-			this.lbl_vet_name.Location = new System.Drawing.Point(118, 164);
+			this.lbl_vet_name.Location = new System.Drawing.Point(542, 86);
 			this.lbl_vet_name.Name = "lbl_vet_name";
 			this.lbl_vet_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_pet_name
 			//
-			this.lbl_pet_name.Location = new System.Drawing.Point(224, 164);
+			this.lbl_pet_name.Location = new System.Drawing.Point(648, 86);
 			this.lbl_pet_name.Name = "lbl_pet_name";
 			this.lbl_pet_name.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label19
 			//
-			this.Label19.Location = new System.Drawing.Point(330, 164);
+			this.Label19.Location = new System.Drawing.Point(12, 112);
 			this.Label19.Name = "Label19";
 			this.Label19.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label17
 			//
-			this.Label17.Location = new System.Drawing.Point(436, 164);
+			this.Label17.Location = new System.Drawing.Point(118, 112);
 			this.Label17.Name = "Label17";
 			this.Label17.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label21
 			//
-			this.Label21.Location = new System.Drawing.Point(542, 164);
+			this.Label21.Location = new System.Drawing.Point(224, 112);
 			this.Label21.Name = "Label21";
 			this.Label21.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label16
 			//
-			this.Label16.Location = new System.Drawing.Point(648, 164);
+			this.Label16.Location = new System.Drawing.Point(330, 112);
 			this.Label16.Name = "Label16";
 			this.Label16.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label20
 			//
-			this.Label20.Location = new System.Drawing.Point(12, 190);
+			this.Label20.Location = new System.Drawing.Point(436, 112);
 			this.Label20.Name = "Label20";
 			this.Label20.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(118, 190);
+			this.Label14.Location = new System.Drawing.Point(542, 112);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
 			//
 			// Panel4
 			//
-			this.Panel4.Location = new System.Drawing.Point(224, 190);
+			this.Panel4.Location = new System.Drawing.Point(12, 138);
 			this.Panel4.Name = "Panel4";
 			this.Panel4.Size = new System.Drawing.Size(200, 120);
 			//
 			// btn_sort_spec_detail
 			//
-			this.btn_sort_spec_detail.Location = new System.Drawing.Point(430, 190);
+			this.btn_sort_spec_detail.Location = new System.Drawing.Point(218, 138);
 			this.btn_sort_spec_detail.Name = "btn_sort_spec_detail";
 			this.btn_sort_spec_detail.Size = new System.Drawing.Size(88, 28);
 			this.btn_sort_spec_detail.TabIndex = 23;
@@ -287,7 +287,7 @@ namespace EvviZo
 			//
 			// btn_copy_spec_detail
 			//
-			this.btn_copy_spec_detail.Location = new System.Drawing.Point(524, 190);
+			this.btn_copy_spec_detail.Location = new System.Drawing.Point(312, 138);
 			this.btn_copy_spec_detail.Name = "btn_copy_spec_detail";
 			this.btn_copy_spec_detail.Size = new System.Drawing.Size(88, 28);
 			this.btn_copy_spec_detail.TabIndex = 24;
@@ -296,26 +296,26 @@ namespace EvviZo
 			//
 			// pnl_discount
 			//
-			this.pnl_discount.Location = new System.Drawing.Point(12, 316);
+			this.pnl_discount.Location = new System.Drawing.Point(406, 138);
 			this.pnl_discount.Name = "pnl_discount";
-			this.pnl_discount.Size = new System.Drawing.Size(200, 120);
+			this.pnl_discount.Size = new System.Drawing.Size(372, 124);
 			//
 			// Label57
 			//
-			this.Label57.Location = new System.Drawing.Point(218, 316);
+			this.Label57.Location = new System.Drawing.Point(12, 268);
 			this.Label57.Name = "Label57";
 			this.Label57.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_discount_by_spec
 			//
-			this.tbx_discount_by_spec.Location = new System.Drawing.Point(324, 316);
+			this.tbx_discount_by_spec.Location = new System.Drawing.Point(110, 18);
 			this.tbx_discount_by_spec.Name = "tbx_discount_by_spec";
 			this.tbx_discount_by_spec.Size = new System.Drawing.Size(160, 23);
 			this.tbx_discount_by_spec.TabIndex = 27;
 			//
 			// btn_change_discount_by_spec
 			//
-			this.btn_change_discount_by_spec.Location = new System.Drawing.Point(490, 316);
+			this.btn_change_discount_by_spec.Location = new System.Drawing.Point(118, 268);
 			this.btn_change_discount_by_spec.Name = "btn_change_discount_by_spec";
 			this.btn_change_discount_by_spec.Size = new System.Drawing.Size(88, 28);
 			this.btn_change_discount_by_spec.TabIndex = 28;
@@ -323,26 +323,26 @@ namespace EvviZo
 			//
 			// FlowLayoutPanel1
 			//
-			this.FlowLayoutPanel1.Location = new System.Drawing.Point(584, 316);
+			this.FlowLayoutPanel1.Location = new System.Drawing.Point(212, 268);
 			this.FlowLayoutPanel1.Name = "FlowLayoutPanel1";
 			this.FlowLayoutPanel1.Size = new System.Drawing.Size(200, 120);
 			//
 			// pnl_diagnosis_anicom_ipet
 			//
-			this.pnl_diagnosis_anicom_ipet.Location = new System.Drawing.Point(12, 442);
+			this.pnl_diagnosis_anicom_ipet.Location = new System.Drawing.Point(418, 268);
 			this.pnl_diagnosis_anicom_ipet.Name = "pnl_diagnosis_anicom_ipet";
 			this.pnl_diagnosis_anicom_ipet.Size = new System.Drawing.Size(200, 120);
 			//
 			// GroupBox13
 			//
-			this.GroupBox13.Location = new System.Drawing.Point(218, 442);
+			this.GroupBox13.Location = new System.Drawing.Point(12, 394);
 			this.GroupBox13.Name = "GroupBox13";
 			this.GroupBox13.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox13.TabStop = false;
 			//
 			// btn_do_last_diag_anicom_ipet
 			//
-			this.btn_do_last_diag_anicom_ipet.Location = new System.Drawing.Point(424, 442);
+			this.btn_do_last_diag_anicom_ipet.Location = new System.Drawing.Point(218, 394);
 			this.btn_do_last_diag_anicom_ipet.Name = "btn_do_last_diag_anicom_ipet";
 			this.btn_do_last_diag_anicom_ipet.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_last_diag_anicom_ipet.TabIndex = 32;
@@ -350,7 +350,7 @@ namespace EvviZo
 			//
 			// btn_diagnosis
 			//
-			this.btn_diagnosis.Location = new System.Drawing.Point(518, 442);
+			this.btn_diagnosis.Location = new System.Drawing.Point(312, 394);
 			this.btn_diagnosis.Name = "btn_diagnosis";
 			this.btn_diagnosis.Size = new System.Drawing.Size(88, 28);
 			this.btn_diagnosis.TabIndex = 33;
@@ -358,34 +358,34 @@ namespace EvviZo
 			//
 			// tbx_diagnosis2_anicom_ipet
 			//
-			this.tbx_diagnosis2_anicom_ipet.Location = new System.Drawing.Point(612, 442);
+			this.tbx_diagnosis2_anicom_ipet.Location = new System.Drawing.Point(406, 394);
 			this.tbx_diagnosis2_anicom_ipet.Name = "tbx_diagnosis2_anicom_ipet";
 			this.tbx_diagnosis2_anicom_ipet.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis2_anicom_ipet.TabIndex = 34;
 			//
 			// tbx_diagnosis1_anicom_ipet
 			//
-			this.tbx_diagnosis1_anicom_ipet.Location = new System.Drawing.Point(12, 568);
+			this.tbx_diagnosis1_anicom_ipet.Location = new System.Drawing.Point(572, 394);
 			this.tbx_diagnosis1_anicom_ipet.Name = "tbx_diagnosis1_anicom_ipet";
 			this.tbx_diagnosis1_anicom_ipet.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis1_anicom_ipet.TabIndex = 35;
 			//
 			// pnl_diagnosis_pf
 			//
-			this.pnl_diagnosis_pf.Location = new System.Drawing.Point(178, 568);
+			this.pnl_diagnosis_pf.Location = new System.Drawing.Point(12, 520);
 			this.pnl_diagnosis_pf.Name = "pnl_diagnosis_pf";
 			this.pnl_diagnosis_pf.Size = new System.Drawing.Size(200, 120);
 			//
 			// GroupBox4
 			//
-			this.GroupBox4.Location = new System.Drawing.Point(384, 568);
+			this.GroupBox4.Location = new System.Drawing.Point(218, 520);
 			this.GroupBox4.Name = "GroupBox4";
 			this.GroupBox4.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox4.TabStop = false;
 			//
 			// btn_do_last_diag2_pf
 			//
-			this.btn_do_last_diag2_pf.Location = new System.Drawing.Point(590, 568);
+			this.btn_do_last_diag2_pf.Location = new System.Drawing.Point(424, 520);
 			this.btn_do_last_diag2_pf.Name = "btn_do_last_diag2_pf";
 			this.btn_do_last_diag2_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_last_diag2_pf.TabIndex = 38;
@@ -393,14 +393,14 @@ namespace EvviZo
 			//
 			// tbx_diagnosis2_pf
 			//
-			this.tbx_diagnosis2_pf.Location = new System.Drawing.Point(12, 694);
+			this.tbx_diagnosis2_pf.Location = new System.Drawing.Point(518, 520);
 			this.tbx_diagnosis2_pf.Name = "tbx_diagnosis2_pf";
 			this.tbx_diagnosis2_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis2_pf.TabIndex = 39;
 			//
 			// btn_set_today2
 			//
-			this.btn_set_today2.Location = new System.Drawing.Point(178, 694);
+			this.btn_set_today2.Location = new System.Drawing.Point(684, 520);
 			this.btn_set_today2.Name = "btn_set_today2";
 			this.btn_set_today2.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_today2.TabIndex = 40;
@@ -409,7 +409,7 @@ namespace EvviZo
 			//
 			// btn_set_yesterday2
 			//
-			this.btn_set_yesterday2.Location = new System.Drawing.Point(272, 694);
+			this.btn_set_yesterday2.Location = new System.Drawing.Point(12, 646);
 			this.btn_set_yesterday2.Name = "btn_set_yesterday2";
 			this.btn_set_yesterday2.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_yesterday2.TabIndex = 41;
@@ -418,7 +418,7 @@ namespace EvviZo
 			//
 			// btn_diagnosis2_pf
 			//
-			this.btn_diagnosis2_pf.Location = new System.Drawing.Point(366, 694);
+			this.btn_diagnosis2_pf.Location = new System.Drawing.Point(106, 646);
 			this.btn_diagnosis2_pf.Name = "btn_diagnosis2_pf";
 			this.btn_diagnosis2_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_diagnosis2_pf.TabIndex = 42;
@@ -426,7 +426,7 @@ namespace EvviZo
 			//
 			// btn_onsetdate2_calender
 			//
-			this.btn_onsetdate2_calender.Location = new System.Drawing.Point(460, 694);
+			this.btn_onsetdate2_calender.Location = new System.Drawing.Point(200, 646);
 			this.btn_onsetdate2_calender.Name = "btn_onsetdate2_calender";
 			this.btn_onsetdate2_calender.Size = new System.Drawing.Size(88, 28);
 			this.btn_onsetdate2_calender.TabIndex = 43;
@@ -434,33 +434,33 @@ namespace EvviZo
 			//
 			// Label18
 			//
-			this.Label18.Location = new System.Drawing.Point(554, 694);
+			this.Label18.Location = new System.Drawing.Point(294, 646);
 			this.Label18.Name = "Label18";
 			this.Label18.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label22
 			//
-			this.Label22.Location = new System.Drawing.Point(660, 694);
+			this.Label22.Location = new System.Drawing.Point(400, 646);
 			this.Label22.Name = "Label22";
 			this.Label22.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_onsetdate2_pf
 			//
-			this.tbx_onsetdate2_pf.Location = new System.Drawing.Point(12, 728);
+			this.tbx_onsetdate2_pf.Location = new System.Drawing.Point(506, 646);
 			this.tbx_onsetdate2_pf.Name = "tbx_onsetdate2_pf";
 			this.tbx_onsetdate2_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_onsetdate2_pf.TabIndex = 46;
 			//
 			// GroupBox3
 			//
-			this.GroupBox3.Location = new System.Drawing.Point(178, 728);
+			this.GroupBox3.Location = new System.Drawing.Point(12, 680);
 			this.GroupBox3.Name = "GroupBox3";
 			this.GroupBox3.Size = new System.Drawing.Size(200, 120);
 			this.GroupBox3.TabStop = false;
 			//
 			// btn_do_last_diag1_pf
 			//
-			this.btn_do_last_diag1_pf.Location = new System.Drawing.Point(384, 728);
+			this.btn_do_last_diag1_pf.Location = new System.Drawing.Point(218, 680);
 			this.btn_do_last_diag1_pf.Name = "btn_do_last_diag1_pf";
 			this.btn_do_last_diag1_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_last_diag1_pf.TabIndex = 48;
@@ -468,14 +468,14 @@ namespace EvviZo
 			//
 			// tbx_diagnosis1_pf
 			//
-			this.tbx_diagnosis1_pf.Location = new System.Drawing.Point(478, 728);
+			this.tbx_diagnosis1_pf.Location = new System.Drawing.Point(312, 680);
 			this.tbx_diagnosis1_pf.Name = "tbx_diagnosis1_pf";
 			this.tbx_diagnosis1_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_diagnosis1_pf.TabIndex = 49;
 			//
 			// btn_set_today1
 			//
-			this.btn_set_today1.Location = new System.Drawing.Point(644, 728);
+			this.btn_set_today1.Location = new System.Drawing.Point(478, 680);
 			this.btn_set_today1.Name = "btn_set_today1";
 			this.btn_set_today1.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_today1.TabIndex = 50;
@@ -484,7 +484,7 @@ namespace EvviZo
 			//
 			// btn_set_yesterday1
 			//
-			this.btn_set_yesterday1.Location = new System.Drawing.Point(12, 854);
+			this.btn_set_yesterday1.Location = new System.Drawing.Point(572, 680);
 			this.btn_set_yesterday1.Name = "btn_set_yesterday1";
 			this.btn_set_yesterday1.Size = new System.Drawing.Size(88, 28);
 			this.btn_set_yesterday1.TabIndex = 51;
@@ -493,7 +493,7 @@ namespace EvviZo
 			//
 			// btn_diagnosis1_pf
 			//
-			this.btn_diagnosis1_pf.Location = new System.Drawing.Point(106, 854);
+			this.btn_diagnosis1_pf.Location = new System.Drawing.Point(666, 680);
 			this.btn_diagnosis1_pf.Name = "btn_diagnosis1_pf";
 			this.btn_diagnosis1_pf.Size = new System.Drawing.Size(88, 28);
 			this.btn_diagnosis1_pf.TabIndex = 52;
@@ -501,7 +501,7 @@ namespace EvviZo
 			//
 			// btn_onsetdate1_calender
 			//
-			this.btn_onsetdate1_calender.Location = new System.Drawing.Point(200, 854);
+			this.btn_onsetdate1_calender.Location = new System.Drawing.Point(12, 806);
 			this.btn_onsetdate1_calender.Name = "btn_onsetdate1_calender";
 			this.btn_onsetdate1_calender.Size = new System.Drawing.Size(88, 28);
 			this.btn_onsetdate1_calender.TabIndex = 53;
@@ -509,75 +509,75 @@ namespace EvviZo
 			//
 			// Label23
 			//
-			this.Label23.Location = new System.Drawing.Point(294, 854);
+			this.Label23.Location = new System.Drawing.Point(106, 806);
 			this.Label23.Name = "Label23";
 			this.Label23.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label24
 			//
-			this.Label24.Location = new System.Drawing.Point(400, 854);
+			this.Label24.Location = new System.Drawing.Point(212, 806);
 			this.Label24.Name = "Label24";
 			this.Label24.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_onsetdate1_pf
 			//
-			this.tbx_onsetdate1_pf.Location = new System.Drawing.Point(506, 854);
+			this.tbx_onsetdate1_pf.Location = new System.Drawing.Point(318, 806);
 			this.tbx_onsetdate1_pf.Name = "tbx_onsetdate1_pf";
 			this.tbx_onsetdate1_pf.Size = new System.Drawing.Size(160, 23);
 			this.tbx_onsetdate1_pf.TabIndex = 56;
 			//
 			// pnl_spec_detail
 			//
-			this.pnl_spec_detail.Location = new System.Drawing.Point(12, 888);
+			this.pnl_spec_detail.Location = new System.Drawing.Point(12, 840);
 			this.pnl_spec_detail.Name = "pnl_spec_detail";
-			this.pnl_spec_detail.Size = new System.Drawing.Size(200, 120);
+			this.pnl_spec_detail.Size = new System.Drawing.Size(372, 228);
 			//
 			// c1fg_spec_detail
 			//
-			this.c1fg_spec_detail.Location = new System.Drawing.Point(218, 888);
+			this.c1fg_spec_detail.Location = new System.Drawing.Point(6, 22);
 			this.c1fg_spec_detail.Name = "c1fg_spec_detail";
 			this.c1fg_spec_detail.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_spec_detail.TabIndex = 58;
 			//
 			// Panel5
 			//
-			this.Panel5.Location = new System.Drawing.Point(12, 1094);
+			this.Panel5.Location = new System.Drawing.Point(390, 840);
 			this.Panel5.Name = "Panel5";
 			this.Panel5.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_detaillist_subtotal
 			//
-			this.lbl_detaillist_subtotal.Location = new System.Drawing.Point(218, 1094);
+			this.lbl_detaillist_subtotal.Location = new System.Drawing.Point(596, 840);
 			this.lbl_detaillist_subtotal.Name = "lbl_detaillist_subtotal";
 			this.lbl_detaillist_subtotal.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label25
 			//
-			this.Label25.Location = new System.Drawing.Point(324, 1094);
+			this.Label25.Location = new System.Drawing.Point(12, 1074);
 			this.Label25.Name = "Label25";
 			this.Label25.Size = new System.Drawing.Size(100, 20);
 			//
 			// Panel6
 			//
-			this.Panel6.Location = new System.Drawing.Point(430, 1094);
+			this.Panel6.Location = new System.Drawing.Point(118, 1074);
 			this.Panel6.Name = "Panel6";
 			this.Panel6.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_detaillist_count
 			//
-			this.lbl_detaillist_count.Location = new System.Drawing.Point(636, 1094);
+			this.lbl_detaillist_count.Location = new System.Drawing.Point(324, 1074);
 			this.lbl_detaillist_count.Name = "lbl_detaillist_count";
 			this.lbl_detaillist_count.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label26
 			//
-			this.Label26.Location = new System.Drawing.Point(12, 1220);
+			this.Label26.Location = new System.Drawing.Point(430, 1074);
 			this.Label26.Name = "Label26";
 			this.Label26.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_del_select
 			//
-			this.btn_del_select.Location = new System.Drawing.Point(118, 1220);
+			this.btn_del_select.Location = new System.Drawing.Point(536, 1074);
 			this.btn_del_select.Name = "btn_del_select";
 			this.btn_del_select.Size = new System.Drawing.Size(88, 28);
 			this.btn_del_select.TabIndex = 65;
@@ -586,7 +586,7 @@ namespace EvviZo
 			//
 			// btn_del_all
 			//
-			this.btn_del_all.Location = new System.Drawing.Point(212, 1220);
+			this.btn_del_all.Location = new System.Drawing.Point(630, 1074);
 			this.btn_del_all.Name = "btn_del_all";
 			this.btn_del_all.Size = new System.Drawing.Size(88, 28);
 			this.btn_del_all.TabIndex = 66;
@@ -595,38 +595,38 @@ namespace EvviZo
 			//
 			// Panel7
 			//
-			this.Panel7.Location = new System.Drawing.Point(306, 1220);
+			this.Panel7.Location = new System.Drawing.Point(12, 1200);
 			this.Panel7.Name = "Panel7";
 			this.Panel7.Size = new System.Drawing.Size(200, 120);
 			//
 			// Label27
 			//
-			this.Label27.Location = new System.Drawing.Point(512, 1220);
+			this.Label27.Location = new System.Drawing.Point(218, 1200);
 			this.Label27.Name = "Label27";
 			this.Label27.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label28
 			//
-			this.Label28.Location = new System.Drawing.Point(618, 1220);
+			this.Label28.Location = new System.Drawing.Point(324, 1200);
 			this.Label28.Name = "Label28";
 			this.Label28.Size = new System.Drawing.Size(100, 20);
 			//
 			// tbx_search
 			//
-			this.tbx_search.Location = new System.Drawing.Point(12, 1346);
+			this.tbx_search.Location = new System.Drawing.Point(430, 1200);
 			this.tbx_search.Name = "tbx_search";
 			this.tbx_search.Size = new System.Drawing.Size(160, 23);
 			this.tbx_search.TabIndex = 70;
 			//
 			// Label29
 			//
-			this.Label29.Location = new System.Drawing.Point(178, 1346);
+			this.Label29.Location = new System.Drawing.Point(596, 1200);
 			this.Label29.Name = "Label29";
 			this.Label29.Size = new System.Drawing.Size(100, 20);
 			//
 			// dbtn_consult_category8
 			//
-			this.dbtn_consult_category8.Location = new System.Drawing.Point(284, 1346);
+			this.dbtn_consult_category8.Location = new System.Drawing.Point(702, 1200);
 			this.dbtn_consult_category8.Name = "dbtn_consult_category8";
 			this.dbtn_consult_category8.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category8.TabIndex = 72;
@@ -634,7 +634,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category7
 			//
-			this.dbtn_consult_category7.Location = new System.Drawing.Point(378, 1346);
+			this.dbtn_consult_category7.Location = new System.Drawing.Point(12, 1326);
 			this.dbtn_consult_category7.Name = "dbtn_consult_category7";
 			this.dbtn_consult_category7.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category7.TabIndex = 73;
@@ -642,7 +642,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category6
 			//
-			this.dbtn_consult_category6.Location = new System.Drawing.Point(472, 1346);
+			this.dbtn_consult_category6.Location = new System.Drawing.Point(106, 1326);
 			this.dbtn_consult_category6.Name = "dbtn_consult_category6";
 			this.dbtn_consult_category6.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category6.TabIndex = 74;
@@ -650,7 +650,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category5
 			//
-			this.dbtn_consult_category5.Location = new System.Drawing.Point(566, 1346);
+			this.dbtn_consult_category5.Location = new System.Drawing.Point(200, 1326);
 			this.dbtn_consult_category5.Name = "dbtn_consult_category5";
 			this.dbtn_consult_category5.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category5.TabIndex = 75;
@@ -658,7 +658,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category4
 			//
-			this.dbtn_consult_category4.Location = new System.Drawing.Point(660, 1346);
+			this.dbtn_consult_category4.Location = new System.Drawing.Point(294, 1326);
 			this.dbtn_consult_category4.Name = "dbtn_consult_category4";
 			this.dbtn_consult_category4.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category4.TabIndex = 76;
@@ -666,7 +666,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category3
 			//
-			this.dbtn_consult_category3.Location = new System.Drawing.Point(12, 1380);
+			this.dbtn_consult_category3.Location = new System.Drawing.Point(388, 1326);
 			this.dbtn_consult_category3.Name = "dbtn_consult_category3";
 			this.dbtn_consult_category3.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category3.TabIndex = 77;
@@ -674,7 +674,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category2
 			//
-			this.dbtn_consult_category2.Location = new System.Drawing.Point(106, 1380);
+			this.dbtn_consult_category2.Location = new System.Drawing.Point(482, 1326);
 			this.dbtn_consult_category2.Name = "dbtn_consult_category2";
 			this.dbtn_consult_category2.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category2.TabIndex = 78;
@@ -682,7 +682,7 @@ namespace EvviZo
 			//
 			// dbtn_consult_category1
 			//
-			this.dbtn_consult_category1.Location = new System.Drawing.Point(200, 1380);
+			this.dbtn_consult_category1.Location = new System.Drawing.Point(576, 1326);
 			this.dbtn_consult_category1.Name = "dbtn_consult_category1";
 			this.dbtn_consult_category1.Size = new System.Drawing.Size(88, 28);
 			this.dbtn_consult_category1.TabIndex = 79;
@@ -690,7 +690,7 @@ namespace EvviZo
 			//
 			// btn_paste_spec
 			//
-			this.btn_paste_spec.Location = new System.Drawing.Point(294, 1380);
+			this.btn_paste_spec.Location = new System.Drawing.Point(670, 1326);
 			this.btn_paste_spec.Name = "btn_paste_spec";
 			this.btn_paste_spec.Size = new System.Drawing.Size(88, 28);
 			this.btn_paste_spec.TabIndex = 80;
@@ -698,7 +698,7 @@ namespace EvviZo
 			//
 			// btn_do_lastspec
 			//
-			this.btn_do_lastspec.Location = new System.Drawing.Point(388, 1380);
+			this.btn_do_lastspec.Location = new System.Drawing.Point(12, 1360);
 			this.btn_do_lastspec.Name = "btn_do_lastspec";
 			this.btn_do_lastspec.Size = new System.Drawing.Size(88, 28);
 			this.btn_do_lastspec.TabIndex = 81;
@@ -706,7 +706,7 @@ namespace EvviZo
 			//
 			// btn_setspec
 			//
-			this.btn_setspec.Location = new System.Drawing.Point(482, 1380);
+			this.btn_setspec.Location = new System.Drawing.Point(106, 1360);
 			this.btn_setspec.Name = "btn_setspec";
 			this.btn_setspec.Size = new System.Drawing.Size(88, 28);
 			this.btn_setspec.TabIndex = 82;
@@ -714,32 +714,32 @@ namespace EvviZo
 			//
 			// pnl_contentslist
 			//
-			this.pnl_contentslist.Location = new System.Drawing.Point(576, 1380);
+			this.pnl_contentslist.Location = new System.Drawing.Point(200, 1360);
 			this.pnl_contentslist.Name = "pnl_contentslist";
 			this.pnl_contentslist.Size = new System.Drawing.Size(200, 120);
 			//
 			// c1fg_contents
 			//
-			this.c1fg_contents.Location = new System.Drawing.Point(12, 1506);
+			this.c1fg_contents.Location = new System.Drawing.Point(12, 1486);
 			this.c1fg_contents.Name = "c1fg_contents";
 			this.c1fg_contents.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_contents.TabIndex = 84;
 			//
 			// pnl_contents_disptype
 			//
-			this.pnl_contents_disptype.Location = new System.Drawing.Point(418, 1506);
+			this.pnl_contents_disptype.Location = new System.Drawing.Point(418, 1486);
 			this.pnl_contents_disptype.Name = "pnl_contents_disptype";
 			this.pnl_contents_disptype.Size = new System.Drawing.Size(200, 120);
 			//
 			// lbl_ryokin_disp_type
 			//
-			this.lbl_ryokin_disp_type.Location = new System.Drawing.Point(624, 1506);
+			this.lbl_ryokin_disp_type.Location = new System.Drawing.Point(624, 1486);
 			this.lbl_ryokin_disp_type.Name = "lbl_ryokin_disp_type";
 			this.lbl_ryokin_disp_type.Size = new System.Drawing.Size(100, 20);
 			//
 			// btn_ryokin_disp_type
 			//
-			this.btn_ryokin_disp_type.Location = new System.Drawing.Point(12, 1712);
+			this.btn_ryokin_disp_type.Location = new System.Drawing.Point(12, 1692);
 			this.btn_ryokin_disp_type.Name = "btn_ryokin_disp_type";
 			this.btn_ryokin_disp_type.Size = new System.Drawing.Size(88, 28);
 			this.btn_ryokin_disp_type.TabIndex = 87;
@@ -747,7 +747,7 @@ namespace EvviZo
 			//
 			// rbtn_disp_both
 			//
-			this.rbtn_disp_both.Location = new System.Drawing.Point(106, 1712);
+			this.rbtn_disp_both.Location = new System.Drawing.Point(106, 1692);
 			this.rbtn_disp_both.Name = "rbtn_disp_both";
 			this.rbtn_disp_both.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_disp_both.TabIndex = 88;
@@ -755,7 +755,7 @@ namespace EvviZo
 			//
 			// rbtn_disp_supplement
 			//
-			this.rbtn_disp_supplement.Location = new System.Drawing.Point(232, 1712);
+			this.rbtn_disp_supplement.Location = new System.Drawing.Point(232, 1692);
 			this.rbtn_disp_supplement.Name = "rbtn_disp_supplement";
 			this.rbtn_disp_supplement.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_disp_supplement.TabIndex = 89;
@@ -763,7 +763,7 @@ namespace EvviZo
 			//
 			// rbtn_disp_normal
 			//
-			this.rbtn_disp_normal.Location = new System.Drawing.Point(358, 1712);
+			this.rbtn_disp_normal.Location = new System.Drawing.Point(358, 1692);
 			this.rbtn_disp_normal.Name = "rbtn_disp_normal";
 			this.rbtn_disp_normal.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_disp_normal.TabIndex = 90;
@@ -771,20 +771,20 @@ namespace EvviZo
 			//
 			// pnl_set_contents
 			//
-			this.pnl_set_contents.Location = new System.Drawing.Point(484, 1712);
+			this.pnl_set_contents.Location = new System.Drawing.Point(484, 1692);
 			this.pnl_set_contents.Name = "pnl_set_contents";
 			this.pnl_set_contents.Size = new System.Drawing.Size(200, 120);
 			//
 			// c1fg_specset
 			//
-			this.c1fg_specset.Location = new System.Drawing.Point(12, 1838);
+			this.c1fg_specset.Location = new System.Drawing.Point(12, 1818);
 			this.c1fg_specset.Name = "c1fg_specset";
 			this.c1fg_specset.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_specset.TabIndex = 92;
 			//
 			// btn_dummy_spec_detail
 			//
-			this.btn_dummy_spec_detail.Location = new System.Drawing.Point(418, 1838);
+			this.btn_dummy_spec_detail.Location = new System.Drawing.Point(418, 1818);
 			this.btn_dummy_spec_detail.Name = "btn_dummy_spec_detail";
 			this.btn_dummy_spec_detail.Size = new System.Drawing.Size(88, 28);
 			this.btn_dummy_spec_detail.TabIndex = 93;
@@ -792,26 +792,33 @@ namespace EvviZo
 			//
 			// Label3
 			//
-			this.Label3.Location = new System.Drawing.Point(512, 1838);
+			this.Label3.Location = new System.Drawing.Point(512, 1818);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(100, 20);
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(618, 1838);
+			this.Label4.Location = new System.Drawing.Point(618, 1818);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
 			//
 			// pnl_cap_spec_list
 			//
-			this.pnl_cap_spec_list.Location = new System.Drawing.Point(12, 2044);
+			this.pnl_cap_spec_list.Location = new System.Drawing.Point(12, 2024);
 			this.pnl_cap_spec_list.Name = "pnl_cap_spec_list";
 			this.pnl_cap_spec_list.Size = new System.Drawing.Size(200, 120);
+			this.pnl_discount.Controls.Add(this.pbx_discount_by_pet);
+			this.gbx_ins.Controls.Add(this.lbl_ins_msg);
+			this.gbx_ins.Controls.Add(this.lbl_ins_limitdate);
+			this.gbx_ins.Controls.Add(this.lbl_ins_no);
+			this.gbx_ins.Controls.Add(this.lbl_ins_corpname);
+			this.pnl_discount.Controls.Add(this.tbx_discount_by_spec);
+			this.pnl_spec_detail.Controls.Add(this.c1fg_spec_detail);
 			//
 			// UserCtrlEkarteAccount
 			//
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.Size = new System.Drawing.Size(820, 2176);
+			this.Size = new System.Drawing.Size(820, 2156);
 			this.Controls.Add(this.pnl_cap_spec_list);
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.Label3);
@@ -850,7 +857,6 @@ namespace EvviZo
 			this.Controls.Add(this.Label25);
 			this.Controls.Add(this.lbl_detaillist_subtotal);
 			this.Controls.Add(this.Panel5);
-			this.Controls.Add(this.c1fg_spec_detail);
 			this.Controls.Add(this.pnl_spec_detail);
 			this.Controls.Add(this.tbx_onsetdate1_pf);
 			this.Controls.Add(this.Label24);
@@ -881,7 +887,6 @@ namespace EvviZo
 			this.Controls.Add(this.pnl_diagnosis_anicom_ipet);
 			this.Controls.Add(this.FlowLayoutPanel1);
 			this.Controls.Add(this.btn_change_discount_by_spec);
-			this.Controls.Add(this.tbx_discount_by_spec);
 			this.Controls.Add(this.Label57);
 			this.Controls.Add(this.pnl_discount);
 			this.Controls.Add(this.btn_copy_spec_detail);
@@ -900,14 +905,9 @@ namespace EvviZo
 			this.Controls.Add(this.Label12);
 			this.Controls.Add(this.Label6);
 			this.Controls.Add(this.Label15);
-			this.Controls.Add(this.lbl_ins_corpname);
 			this.Controls.Add(this.Label2);
-			this.Controls.Add(this.lbl_ins_no);
 			this.Controls.Add(this.Label1);
-			this.Controls.Add(this.lbl_ins_limitdate);
-			this.Controls.Add(this.lbl_ins_msg);
 			this.Controls.Add(this.gbx_ins);
-			this.Controls.Add(this.pbx_discount_by_pet);
 			this.Controls.Add(this.lbl_karte_no);
 			this.Name = "UserCtrlEkarteAccount";
 			this.gbx_ins.ResumeLayout(false);
@@ -928,6 +928,182 @@ namespace EvviZo
 			this.pnl_set_contents.ResumeLayout(false);
 			this.pnl_cap_spec_list.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void vZ(object sender, EventArgs e)
+		{
+		}
+
+		private void xu(object sender, EventArgs e)
+		{
+		}
+
+		private void qh(object sender, EventArgs e)
+		{
+		}
+
+		private void c9(object sender, EventArgs e)
+		{
+		}
+
+		private void cw(object sender, EventArgs e)
+		{
+		}
+
+		private void x4(object sender, EventArgs e)
+		{
+		}
+
+		private void xP(object sender, EventArgs e)
+		{
+		}
+
+		private void e(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void ce(object sender, EventArgs e)
+		{
+		}
+
+		private void b(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
+		{
+		}
+
+		private void sge(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+		}
+
+		private void c7(object sender, EventArgs e)
+		{
+		}
+
+		private void xI(object sender, EventArgs e)
+		{
+		}
+
+		private void r(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void xZ(object sender, EventArgs e)
+		{
+		}
+
+		private void xf(object sender, EventArgs e)
+		{
+		}
+
+		private void xk(object sender, EventArgs e)
+		{
+		}
+
+		private void xY(object sender, EventArgs e)
+		{
+		}
+
+		private void g(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		{
+		}
+
+		private void __n7902699be42c8a8e46fbbb45(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void H(object sender, KeyEventArgs e)
+		{
+		}
+
+		private void w(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		{
+		}
+
+		private void xp(object sender, EventArgs e)
+		{
+		}
+
+		private void xo(object sender, EventArgs e)
+		{
+		}
+
+		private void x5(object sender, EventArgs e)
+		{
+		}
+
+		private void xn(object sender, EventArgs e)
+		{
+		}
+
+		private void c8(object sender, EventArgs e)
+		{
+		}
+
+		private void cb(object sender, EventArgs e)
+		{
+		}
+
+		private void h(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void cF(object sender, EventArgs e)
+		{
+		}
+
+		private void cg(object sender, EventArgs e)
+		{
+		}
+
+		private void cQ(object sender, EventArgs e)
+		{
+		}
+
+		private void xl(object sender, EventArgs e)
+		{
+		}
+
+		private void xC(object sender, EventArgs e)
+		{
+		}
+
+		private void cq(object sender, EventArgs e)
+		{
+		}
+
+		private void cz(object sender, EventArgs e)
+		{
+		}
+
+		private void cK(object sender, EventArgs e)
+		{
+		}
+
+		private void cH(object sender, EventArgs e)
+		{
+		}
+
+		private void cG(object sender, EventArgs e)
+		{
+		}
+
+		private void cr(object sender, EventArgs e)
+		{
+		}
+
+		private void xm(object sender, EventArgs e)
+		{
+		}
+
+		private void cc(object sender, EventArgs e)
+		{
+		}
+
+		private void cx(object sender, EventArgs e)
+		{
+		}
+
+		private void xi(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -664,6 +665,82 @@ namespace EvviZo
 			this.pnl_medicine_amount_unitRenamed.ResumeLayout(false);
 			this.Panel1Renamed.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void btn_ps_set3_Clicked(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set1_Clicked(object sender, EventArgs e)
+		{
+		}
+
+		private void btn_ps_set2_Clicked(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_admin_user_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void Button_admin_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void tbx_medicine_amount1_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void medicine_amount1_keypress_event(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void medicine_amount2_keypress_event(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void rbtn_unit_user_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void rbtn_unit_user_CheckedChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void lbl_medicine_zoom_Clicked(object sender, EventArgs e)
+		{
+		}
+
+		private void Button_all_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void TextBox_Search_TextChanged(object sender, EventArgs e)
+		{
+		}
+
+		private void Combobox_medical_type_Clicked(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_SelChange(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_DoubleClick(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void c1fg_medicine_list_Enter(object sender, EventArgs e)
+		{
 		}
 	}
 }

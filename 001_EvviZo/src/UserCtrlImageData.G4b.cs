@@ -1,3 +1,6 @@
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic;
 using System;
 using System.Windows.Forms;
 using System.Collections.Generic;
@@ -277,6 +280,30 @@ namespace EvviZo
 			this.Panel3.ResumeLayout(false);
 			this.Panel2.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void OnForcusLeave(object sender, EventArgs e)
+		{
+		}
+
+		private void OnForcusEnter(object sender, EventArgs e)
+		{
+		}
+
+		private void pbx_img_Click(object sender, EventArgs e)
+		{
+		}
+
+		private void MoviePictureBox_MouseDoubleClick(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void pnl_imgback_Paint(object sender, PaintEventArgs e)
+		{
+		}
+
+		private void UserCtrlImageData_Load(object sender, EventArgs e)
+		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using System.Data;
 using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
@@ -188,6 +189,26 @@ namespace EvviZo
 			this.Panel9.ResumeLayout(false);
 			this.Panel15.ResumeLayout(false);
 			this.ResumeLayout(false);
+		}
+
+		private void PanelEx_Paint(object sender, PaintEventArgs e)
+		{
+		}
+
+		private void UserCtrlImagePane1_MouseDown(object sender, EventArgs e)
+		{
+		}
+
+		private void UserCtrlImagePane_Leave(object sender, EventArgs e)
+		{
+		}
+
+		private void UserCtrlImagePane_Load(object sender, EventArgs e)
+		{
+		}
+
+		private void UserCtrlImagePane_Enter(object sender, EventArgs e)
+		{
 		}
 	}
 }

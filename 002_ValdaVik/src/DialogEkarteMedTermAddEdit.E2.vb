@@ -1,8 +1,6 @@
 ' DialogEkarteMedTermAddEdit: the handlers its constructors wire and the names it uses.
 ' Column names and texts are the hidden table W.ap (the term columns are the ones FormEkarteMedicalTerm
 ' reads); fees come from W.ad.MST_RYOKIN.
-Imports System.Data.SqlClient
-
 Partial Public Class DialogEkarteMedTermAddEdit
 
     ''' <summary>
@@ -42,7 +40,7 @@ Partial Public Class DialogEkarteMedTermAddEdit
         If Not IsNumeric(Me.tbx_ryokin_no.Text) Then Exit Sub
         Try
             Dim dt As New DataTable
-            Using sda As New SqlDataAdapter(Global.W.ad.SELECT_ & Global.W.ad.MST_RYOKIN & " WHERE " & MST_RYOKIN_NO & " = @no", Global.W.ad.W)
+            Using sda As New SqlClient.SqlDataAdapter(Global.W.ad.SELECT_ & Global.W.ad.MST_RYOKIN & " WHERE " & MST_RYOKIN_NO & " = @no", Global.W.ad.W)
                 sda.SelectCommand.Parameters.AddWithValue("@no", Me.tbx_ryokin_no.Text)
                 sda.Fill(dt)
             End Using

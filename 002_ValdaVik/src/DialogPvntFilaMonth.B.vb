@@ -44,11 +44,20 @@ Partial Public Class DialogPvntFilaMonth
     End Property
 
     ''' <summary>
-    ''' 月のチェックが変更された: チェックした月を強調表示する
+    ''' 月のチェックが変更された: 今月の次から見て最初にチェックされた月を次回として表示する
     ''' </summary>
     Private Sub cbx_month_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim cbx As CheckBox = CType(sender, CheckBox)
-        cbx.BackColor = If(cbx.Checked, W.ad.colorG1, Color.Transparent)
+        Dim boxes As CheckBox() = {cbx_month_1, cbx_month_2, cbx_month_3, cbx_month_4, cbx_month_5, cbx_month_6, _
+                                   cbx_month_7, cbx_month_8, cbx_month_9, cbx_month_10, cbx_month_11, cbx_month_12}
+        Dim thisMonth As New Date(Today.Year, Today.Month, 1)
+        lbl_next_date.Text = ""
+        For n As Integer = 1 To 12
+            Dim d As Date = thisMonth.AddMonths(n)
+            If boxes(d.Month - 1).Checked Then
+                lbl_next_date.Text = d.ToString("yyyy/MM")
+                Exit For
+            End If
+        Next
     End Sub
 
 End Class

@@ -7,3 +7,5 @@ global using modMain = w.ac;
 global using GlobalDefine = w.ac;
 global using ModuleGlobal = w.ac;
 global using DbCommon = w.ac;
+global using Defines = w.ac;
+global using World = w.ac;

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[734020];
+        private static readonly object trw = new byte[743204];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -19751,7 +19751,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690660, 32);
         }
 
-        internal static object anjc()
+        internal static string anjc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 690692, 32);
         }
@@ -20511,7 +20511,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 695524, 32);
         }
 
-        internal static object anun()
+        internal static string anun()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 695556, 32);
         }
@@ -20756,7 +20756,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697092, 32);
         }
 
-        internal static object anyx()
+        internal static string anyx()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697124, 32);
         }
@@ -20771,7 +20771,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697188, 32);
         }
 
-        internal static object anzg()
+        internal static string anzg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 697220, 32);
         }
@@ -26519,6 +26519,1441 @@ namespace g
         internal static object gocf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 733988, 32);
+        }
+
+        internal static object g5pa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734020, 32);
+        }
+
+        internal static object g5pb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734052, 32);
+        }
+
+        internal static object g5pc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734084, 32);
+        }
+
+        internal static object goao()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734116, 32);
+        }
+
+        internal static object gtaa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734148, 32);
+        }
+
+        internal static object gtab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734180, 32);
+        }
+
+        internal static object gxbaa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734212, 32);
+        }
+
+        internal static object gxbab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734244, 32);
+        }
+
+        internal static object gxbac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734276, 32);
+        }
+
+        internal static object gxbad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734308, 32);
+        }
+
+        internal static object gxbae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734340, 32);
+        }
+
+        internal static object gxbaf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734372, 32);
+        }
+
+        internal static object gxbag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734404, 32);
+        }
+
+        internal static object gxbah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734436, 32);
+        }
+
+        internal static object gxbai()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734468, 32);
+        }
+
+        internal static object gxbaj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734500, 32);
+        }
+
+        internal static object gxbak()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734532, 32);
+        }
+
+        internal static object gxbal()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734564, 32);
+        }
+
+        internal static object gxbam()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734596, 32);
+        }
+
+        internal static object gxban()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734628, 32);
+        }
+
+        internal static object gxbao()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734660, 32);
+        }
+
+        internal static object gxbap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734692, 32);
+        }
+
+        internal static object gxbaq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734724, 32);
+        }
+
+        internal static object gxbar()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734756, 32);
+        }
+
+        internal static object gxbas()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734788, 32);
+        }
+
+        internal static object gxbat()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734820, 32);
+        }
+
+        internal static object gxbau()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734852, 32);
+        }
+
+        internal static object gxbav()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734884, 32);
+        }
+
+        internal static object gxbaw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734916, 32);
+        }
+
+        internal static object gxbax()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734948, 32);
+        }
+
+        internal static object gxbay()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 734980, 32);
+        }
+
+        internal static object gxbaz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735012, 32);
+        }
+
+        internal static object gxbba()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735044, 32);
+        }
+
+        internal static object gxbbb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735076, 32);
+        }
+
+        internal static object gxbbc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735108, 32);
+        }
+
+        internal static object gxbbd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735140, 32);
+        }
+
+        internal static object gxbbe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735172, 32);
+        }
+
+        internal static object gxbbf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735204, 32);
+        }
+
+        internal static object gxbbg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735236, 32);
+        }
+
+        internal static object gxbbh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735268, 32);
+        }
+
+        internal static object gxbbi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735300, 32);
+        }
+
+        internal static object gxbbj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735332, 32);
+        }
+
+        internal static object gxbbk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735364, 32);
+        }
+
+        internal static object gxbbl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735396, 32);
+        }
+
+        internal static object gxbbm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735428, 32);
+        }
+
+        internal static object gxbbn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735460, 32);
+        }
+
+        internal static object gxbbo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735492, 32);
+        }
+
+        internal static object gxbbp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735524, 32);
+        }
+
+        internal static object gxbbq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735556, 32);
+        }
+
+        internal static object gxbbr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735588, 32);
+        }
+
+        internal static object gxbbs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735620, 32);
+        }
+
+        internal static object gxbbt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735652, 32);
+        }
+
+        internal static object gyaaa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735684, 32);
+        }
+
+        internal static object gyaab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735716, 32);
+        }
+
+        internal static object gyaac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735748, 32);
+        }
+
+        internal static object gyaad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735780, 32);
+        }
+
+        internal static object gyaae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735812, 32);
+        }
+
+        internal static object gyaaf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735844, 32);
+        }
+
+        internal static object gyaag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735876, 32);
+        }
+
+        internal static object gyaah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735908, 32);
+        }
+
+        internal static object gyaai()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735940, 32);
+        }
+
+        internal static object gyaaj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 735972, 32);
+        }
+
+        internal static object gybaa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736004, 32);
+        }
+
+        internal static object gybab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736036, 32);
+        }
+
+        internal static object gybac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736068, 32);
+        }
+
+        internal static object gybad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736100, 32);
+        }
+
+        internal static object gybae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736132, 32);
+        }
+
+        internal static object gybaf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736164, 32);
+        }
+
+        internal static object gybag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736196, 32);
+        }
+
+        internal static object gybah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736228, 32);
+        }
+
+        internal static object gybai()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736260, 32);
+        }
+
+        internal static object gybaj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736292, 32);
+        }
+
+        internal static object gybak()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736324, 32);
+        }
+
+        internal static object gybal()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736356, 32);
+        }
+
+        internal static object gybam()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736388, 32);
+        }
+
+        internal static object gyban()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736420, 32);
+        }
+
+        internal static object gybao()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736452, 32);
+        }
+
+        internal static object gybap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736484, 32);
+        }
+
+        internal static object gybaq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736516, 32);
+        }
+
+        internal static object gybar()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736548, 32);
+        }
+
+        internal static object gybas()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736580, 32);
+        }
+
+        internal static object gybat()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736612, 32);
+        }
+
+        internal static object gybau()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736644, 32);
+        }
+
+        internal static object gybav()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736676, 32);
+        }
+
+        internal static object gybaw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736708, 32);
+        }
+
+        internal static object gybax()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736740, 32);
+        }
+
+        internal static object gybay()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736772, 32);
+        }
+
+        internal static object gybaz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736804, 32);
+        }
+
+        internal static object gybba()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736836, 32);
+        }
+
+        internal static object gybbb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736868, 32);
+        }
+
+        internal static object gybbc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736900, 32);
+        }
+
+        internal static object gybbd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736932, 32);
+        }
+
+        internal static object gybbe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736964, 32);
+        }
+
+        internal static object gybbf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 736996, 32);
+        }
+
+        internal static object gybbg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737028, 32);
+        }
+
+        internal static object gybbh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737060, 32);
+        }
+
+        internal static object gybbi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737092, 32);
+        }
+
+        internal static object gybbj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737124, 32);
+        }
+
+        internal static object gybbk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737156, 32);
+        }
+
+        internal static object gybbl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737188, 32);
+        }
+
+        internal static object gybbm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737220, 32);
+        }
+
+        internal static object gybbn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737252, 32);
+        }
+
+        internal static object gybbo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737284, 32);
+        }
+
+        internal static object gybbp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737316, 32);
+        }
+
+        internal static object gybbq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737348, 32);
+        }
+
+        internal static object gybbr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737380, 32);
+        }
+
+        internal static object gybbs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737412, 32);
+        }
+
+        internal static object gybbt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737444, 32);
+        }
+
+        internal static object gybbu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737476, 32);
+        }
+
+        internal static object gybbv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737508, 32);
+        }
+
+        internal static object gybbw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737540, 32);
+        }
+
+        internal static object gybbx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737572, 32);
+        }
+
+        internal static object gybby()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737604, 32);
+        }
+
+        internal static object gybbz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737636, 32);
+        }
+
+        internal static object gybca()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737668, 32);
+        }
+
+        internal static object gybcb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737700, 32);
+        }
+
+        internal static object gybcc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737732, 32);
+        }
+
+        internal static object gybcd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737764, 32);
+        }
+
+        internal static object gybce()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737796, 32);
+        }
+
+        internal static object gybcf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737828, 32);
+        }
+
+        internal static object gybcg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737860, 32);
+        }
+
+        internal static object gybch()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737892, 32);
+        }
+
+        internal static object gybci()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737924, 32);
+        }
+
+        internal static object gybcj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737956, 32);
+        }
+
+        internal static object gybck()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 737988, 32);
+        }
+
+        internal static object gybcl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738020, 32);
+        }
+
+        internal static object gybcm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738052, 32);
+        }
+
+        internal static object gybcn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738084, 32);
+        }
+
+        internal static object gybco()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738116, 32);
+        }
+
+        internal static object gybcp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738148, 32);
+        }
+
+        internal static object gybcq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738180, 32);
+        }
+
+        internal static object gybcr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738212, 32);
+        }
+
+        internal static object gybcs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738244, 32);
+        }
+
+        internal static object gybct()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738276, 32);
+        }
+
+        internal static object gybcu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738308, 32);
+        }
+
+        internal static object gybcv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738340, 32);
+        }
+
+        internal static object gybcw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738372, 32);
+        }
+
+        internal static object gybcx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738404, 32);
+        }
+
+        internal static object gybcy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738436, 32);
+        }
+
+        internal static object gybcz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738468, 32);
+        }
+
+        internal static object gybda()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738500, 32);
+        }
+
+        internal static object gybdb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738532, 32);
+        }
+
+        internal static object gybdc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738564, 32);
+        }
+
+        internal static object gybdd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738596, 32);
+        }
+
+        internal static object gybde()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738628, 32);
+        }
+
+        internal static object gybdf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738660, 32);
+        }
+
+        internal static object gybdg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738692, 32);
+        }
+
+        internal static object gybdh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738724, 32);
+        }
+
+        internal static object gybdi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738756, 32);
+        }
+
+        internal static object gybdj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738788, 32);
+        }
+
+        internal static object gybdk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738820, 32);
+        }
+
+        internal static object gybdl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738852, 32);
+        }
+
+        internal static object gybdm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738884, 32);
+        }
+
+        internal static object gybdn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738916, 32);
+        }
+
+        internal static object gybdo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738948, 32);
+        }
+
+        internal static object gybdp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 738980, 32);
+        }
+
+        internal static object gybdq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739012, 32);
+        }
+
+        internal static object gybdr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739044, 32);
+        }
+
+        internal static object gybds()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739076, 32);
+        }
+
+        internal static object gybdt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739108, 32);
+        }
+
+        internal static object gybdu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739140, 32);
+        }
+
+        internal static object gybdv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739172, 32);
+        }
+
+        internal static object gybdw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739204, 32);
+        }
+
+        internal static object gybdx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739236, 32);
+        }
+
+        internal static object gybdy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739268, 32);
+        }
+
+        internal static object gybdz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739300, 32);
+        }
+
+        internal static object gybea()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739332, 32);
+        }
+
+        internal static object gybeb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739364, 32);
+        }
+
+        internal static object gybec()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739396, 32);
+        }
+
+        internal static object gybed()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739428, 32);
+        }
+
+        internal static object gybee()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739460, 32);
+        }
+
+        internal static object gybef()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739492, 32);
+        }
+
+        internal static object gybeg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739524, 32);
+        }
+
+        internal static object gybeh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739556, 32);
+        }
+
+        internal static object gybei()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739588, 32);
+        }
+
+        internal static object gybej()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739620, 32);
+        }
+
+        internal static object gybek()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739652, 32);
+        }
+
+        internal static object gybel()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739684, 32);
+        }
+
+        internal static object gybem()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739716, 32);
+        }
+
+        internal static object gyben()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739748, 32);
+        }
+
+        internal static object gybeo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739780, 32);
+        }
+
+        internal static object gybep()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739812, 32);
+        }
+
+        internal static object gybeq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739844, 32);
+        }
+
+        internal static object gyber()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739876, 32);
+        }
+
+        internal static object gybes()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739908, 32);
+        }
+
+        internal static object gybet()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739940, 32);
+        }
+
+        internal static object gybeu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 739972, 32);
+        }
+
+        internal static object gybev()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740004, 32);
+        }
+
+        internal static object gybew()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740036, 32);
+        }
+
+        internal static object gybex()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740068, 32);
+        }
+
+        internal static object gybey()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740100, 32);
+        }
+
+        internal static object gybez()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740132, 32);
+        }
+
+        internal static object gybfa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740164, 32);
+        }
+
+        internal static object gybfb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740196, 32);
+        }
+
+        internal static object gybfc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740228, 32);
+        }
+
+        internal static object gybfd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740260, 32);
+        }
+
+        internal static object gybfe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740292, 32);
+        }
+
+        internal static object gybff()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740324, 32);
+        }
+
+        internal static object gybfg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740356, 32);
+        }
+
+        internal static object gybfh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740388, 32);
+        }
+
+        internal static object gybfi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740420, 32);
+        }
+
+        internal static object gybfj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740452, 32);
+        }
+
+        internal static object gybfk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740484, 32);
+        }
+
+        internal static object gybfl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740516, 32);
+        }
+
+        internal static object gybfm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740548, 32);
+        }
+
+        internal static object gybfn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740580, 32);
+        }
+
+        internal static object gybfo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740612, 32);
+        }
+
+        internal static object gybfp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740644, 32);
+        }
+
+        internal static object gybfq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740676, 32);
+        }
+
+        internal static object gybfr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740708, 32);
+        }
+
+        internal static object gybfs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740740, 32);
+        }
+
+        internal static object gybft()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740772, 32);
+        }
+
+        internal static object gybfu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740804, 32);
+        }
+
+        internal static object gybfv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740836, 32);
+        }
+
+        internal static object gybfw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740868, 32);
+        }
+
+        internal static object gybfx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740900, 32);
+        }
+
+        internal static object gybfy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740932, 32);
+        }
+
+        internal static object gybfz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740964, 32);
+        }
+
+        internal static object gybga()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 740996, 32);
+        }
+
+        internal static object gybgb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741028, 32);
+        }
+
+        internal static object gybgc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741060, 32);
+        }
+
+        internal static object gybgd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741092, 32);
+        }
+
+        internal static object gybge()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741124, 32);
+        }
+
+        internal static object gybgf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741156, 32);
+        }
+
+        internal static object gybgg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741188, 32);
+        }
+
+        internal static object gybgh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741220, 32);
+        }
+
+        internal static object gybgi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741252, 32);
+        }
+
+        internal static object gybgj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741284, 32);
+        }
+
+        internal static object gybgk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741316, 32);
+        }
+
+        internal static object gybgl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741348, 32);
+        }
+
+        internal static object gybgm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741380, 32);
+        }
+
+        internal static object gybgn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741412, 32);
+        }
+
+        internal static object gybgo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741444, 32);
+        }
+
+        internal static object gybgp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741476, 32);
+        }
+
+        internal static object gybgq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741508, 32);
+        }
+
+        internal static object gybgr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741540, 32);
+        }
+
+        internal static object gybgs()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741572, 32);
+        }
+
+        internal static object gybgt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741604, 32);
+        }
+
+        internal static object gybgu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741636, 32);
+        }
+
+        internal static object gybgv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741668, 32);
+        }
+
+        internal static object gybgw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741700, 32);
+        }
+
+        internal static object gybgx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741732, 32);
+        }
+
+        internal static object gybgy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741764, 32);
+        }
+
+        internal static object gybgz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741796, 32);
+        }
+
+        internal static object gybha()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741828, 32);
+        }
+
+        internal static object gybhb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741860, 32);
+        }
+
+        internal static object gybhc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741892, 32);
+        }
+
+        internal static object gybhd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741924, 32);
+        }
+
+        internal static object gybhe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741956, 32);
+        }
+
+        internal static object gybhf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 741988, 32);
+        }
+
+        internal static object gybhg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742020, 32);
+        }
+
+        internal static object gybhh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742052, 32);
+        }
+
+        internal static object gycaa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742084, 32);
+        }
+
+        internal static object gycab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742116, 32);
+        }
+
+        internal static object gycac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742148, 32);
+        }
+
+        internal static object gycad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742180, 32);
+        }
+
+        internal static object gycae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742212, 32);
+        }
+
+        internal static object gycaf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742244, 32);
+        }
+
+        internal static object gycag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742276, 32);
+        }
+
+        internal static object gycah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742308, 32);
+        }
+
+        internal static object gycai()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742340, 32);
+        }
+
+        internal static object gycaj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742372, 32);
+        }
+
+        internal static object gycak()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742404, 32);
+        }
+
+        internal static object gycal()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742436, 32);
+        }
+
+        internal static object gycam()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742468, 32);
+        }
+
+        internal static object gycan()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742500, 32);
+        }
+
+        internal static object gycao()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742532, 32);
+        }
+
+        internal static object gycap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742564, 32);
+        }
+
+        internal static object gycaq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742596, 32);
+        }
+
+        internal static object gycar()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742628, 32);
+        }
+
+        internal static object gycas()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742660, 32);
+        }
+
+        internal static object gycat()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742692, 32);
+        }
+
+        internal static object gycau()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742724, 32);
+        }
+
+        internal static object gycav()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742756, 32);
+        }
+
+        internal static object gycaw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742788, 32);
+        }
+
+        internal static object gycax()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742820, 32);
+        }
+
+        internal static object gycay()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742852, 32);
+        }
+
+        internal static object gycaz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742884, 32);
+        }
+
+        internal static object gycba()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742916, 32);
+        }
+
+        internal static object gycbb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742948, 32);
+        }
+
+        internal static object gycbc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 742980, 32);
+        }
+
+        internal static object gycbd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743012, 32);
+        }
+
+        internal static object gzqf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743044, 32);
+        }
+
+        internal static object gzqg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743076, 32);
+        }
+
+        internal static object gzqh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743108, 32);
+        }
+
+        internal static object gzqi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743140, 32);
+        }
+
+        internal static object gzqj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743172, 32);
         }
     }
 }

@@ -8,7 +8,7 @@ namespace w
 		// Text of an ABS1231.DLL return code.
 		internal static object xfx(int code)
 		{
-			return v.getDecordDLLReturnCode(ref code);
+			return global::w.v.getDecordDLLReturnCode(ref code);
 		}
 
 		// The label-width shortening of ә.υ under its readable name.

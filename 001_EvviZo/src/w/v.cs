@@ -314,8 +314,8 @@ namespace w
                 intRetCode = 0;
                 if (sBln_DLLActiveFlag == false)
                 {
-                    intRetCode = CRWInitialize2(w.v.ComParaRW.Port, w.v.ComParaRW.Baudrate, w.v.ComParaRW.Parity,
-                                                w.v.ComParaRW.StopBit, w.v.ComParaRW.TimeOut);
+                    intRetCode = CRWInitialize2(global::w.v.ComParaRW.Port, global::w.v.ComParaRW.Baudrate, global::w.v.ComParaRW.Parity,
+                                                global::w.v.ComParaRW.StopBit, global::w.v.ComParaRW.TimeOut);
                 }
 
                 if (intRetCode == 0)
@@ -325,7 +325,7 @@ namespace w
                     // Order matters. The communication retry is set before the first device
                     // command, and print setup and device retry follow only after the status is
                     // clear.
-                    intRetCode = CRWSetCommunicateRetry(w.v.ComParaRW.ComRetry);
+                    intRetCode = CRWSetCommunicateRetry(global::w.v.ComParaRW.ComRetry);
                     if (intRetCode == 0)
                         intRetCode = CRWLInitialize2(ref bytResponse[1], 0x31, 0x31);
 
@@ -398,7 +398,7 @@ namespace w
                                     {
                                         // The checked cast throws OverflowException if
                                         // ComParaRW.Retry is outside 0 to 255.
-                                        intRetCode = CRWLSetRetry(ref bytResponse[1], checked((byte)w.v.ComParaRW.Retry));
+                                        intRetCode = CRWLSetRetry(ref bytResponse[1], checked((byte)global::w.v.ComParaRW.Retry));
                                         if (intRetCode == 0)
                                         {
                                             if (bytResponse[2] != 0x30 && bytResponse[3] != 0x30)
@@ -570,7 +570,7 @@ namespace w
 
                 // Fills WriteData.Data, whose element 1 is where the DLL reads the 69 data bytes
                 // from.
-                w.v.getWriteData(ref strWriteText);
+                global::w.v.getWriteData(ref strWriteText);
                 intRet = CRWLWriteData2(ref bytRes[1], 0x30, 0x31, 0x30, ref WriteData.Data[1]);
 
                 if (intRet == 0)

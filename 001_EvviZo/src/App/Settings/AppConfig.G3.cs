@@ -23,6 +23,15 @@ namespace App.Settings
             }
         }
 
+        // The connection as DialogEparkPetAdd names it.
+        internal static string conn_string
+        {
+            get
+            {
+                return Q;
+            }
+        }
+
         // Saved search conditions.
         internal static readonly string TBL_CONDITION = Conversions.ToString(ResourceStrings.gzqa());
 
@@ -42,6 +51,17 @@ namespace App.Settings
         internal const string SCP_COLUMN_NAME_110_ROW_101_04 = "ROW_ODD";
 
         internal const string SCP_COLUMN_NAME_110_ROW_101_05 = "ROW_SELECTED";
+
+        // Registry names of the reservation print settings and their defaults.
+        internal static readonly string ox = Conversions.ToString(ResourceStrings.gzqf());
+
+        internal static readonly string ReadReg = Conversions.ToString(ResourceStrings.gzqg());
+
+        internal static readonly string COMMON_REGKEY = Conversions.ToString(ResourceStrings.gzqh());
+
+        internal static readonly string landscape = Conversions.ToString(ResourceStrings.gzqi());
+
+        internal static readonly string strPrtColor = Conversions.ToString(ResourceStrings.gzqj());
 
         // Programs are started by name plus this extension.
         internal const string ExeExtension = ".exe";

@@ -1,0 +1,117 @@
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	/// <summary>
+	/// The readable names FormConsultHistory.16.Designer reads (its own resource table).
+	/// </summary>
+	internal static class Texts
+	{
+		internal static readonly string ColDate = "date";
+		internal static readonly string ColField1 = "field1";
+		internal static readonly string ColField2 = "field2";
+		internal static readonly string ColField3 = "field3";
+		internal static readonly string ColField4 = "field4";
+		internal static readonly string ColField5 = "field5";
+		internal static readonly string ColFileName = "file_name";
+		internal static readonly string ColHistoryId = "history_id";
+		internal static readonly string ColId = "id";
+		internal static readonly string ColKind = "kind";
+		internal static readonly string ColLevel = "level";
+		internal static readonly string ColRegDate = "reg_date";
+		internal static readonly string ColSchemaData = "schema_data";
+		internal static readonly string ColSchemaId = "schema_id";
+		internal static readonly string ColStaff = "staff";
+		internal static readonly string EXERR7124 = Conversions.ToString(ResourceStrings.gybaa());
+		internal static readonly string ExtImage1 = ".jpg";
+		internal static readonly string ExtImage2 = ".jpeg";
+		internal static readonly string ExtImage3 = ".png";
+		internal static readonly string ExtImage4 = ".bmp";
+		internal static readonly string ExtMovie1 = ".mp4";
+		internal static readonly string ExtMovie2 = ".avi";
+		internal static readonly string ExtMovie3 = ".wmv";
+		internal static readonly string ExtMovie4 = ".mov";
+		internal static readonly string ExtMovie5 = ".mpg";
+		internal static readonly string ExtPdf = ".pdf";
+		internal static readonly string FilterBenExam = Conversions.ToString(ResourceStrings.gybab());
+		internal static readonly string FilterBloodExam = Conversions.ToString(ResourceStrings.gybac());
+		internal static readonly string FilterEtcExam = Conversions.ToString(ResourceStrings.gybad());
+		internal static readonly string FilterFilaExam = Conversions.ToString(ResourceStrings.gybae());
+		internal static readonly string FilterFilaria = Conversions.ToString(ResourceStrings.gybaf());
+		internal static readonly string FilterKyoken = Conversions.ToString(ResourceStrings.gybag());
+		internal static readonly string FilterMemo = Conversions.ToString(ResourceStrings.gybah());
+		internal static readonly string FilterNekoExam = Conversions.ToString(ResourceStrings.gybai());
+		internal static readonly string FilterNomi = Conversions.ToString(ResourceStrings.gybaj());
+		internal static readonly string FilterNyoExam = Conversions.ToString(ResourceStrings.gybak());
+		internal static readonly string FilterSoap = Conversions.ToString(ResourceStrings.gybal());
+		internal static readonly string FilterTreat = Conversions.ToString(ResourceStrings.gybam());
+		internal static readonly string FilterVaccine = Conversions.ToString(ResourceStrings.gyban());
+		internal static readonly string ImageLevel = Conversions.ToString(ResourceStrings.gybao());
+		internal static readonly string ImageRegDate = Conversions.ToString(ResourceStrings.gybap());
+		internal static readonly string ImageStaff = Conversions.ToString(ResourceStrings.gybaq());
+		internal static readonly string ImagesJoin = Conversions.ToString(ResourceStrings.gybar());
+		internal static readonly string ImagesTail = Conversions.ToString(ResourceStrings.gybas());
+		internal static readonly string ImagesWhere = Conversions.ToString(ResourceStrings.gybat());
+		internal static readonly string InfoBenExamDen = Conversions.ToString(ResourceStrings.gybau());
+		internal static readonly string InfoBloodDen = Conversions.ToString(ResourceStrings.gybav());
+		internal static readonly string InfoConsentDen = Conversions.ToString(ResourceStrings.gybaw());
+		internal static readonly string InfoExamDen = Conversions.ToString(ResourceStrings.gybax());
+		internal static readonly string InfoFilaDen = Conversions.ToString(ResourceStrings.gybay());
+		internal static readonly string InfoFilaExamDen = Conversions.ToString(ResourceStrings.gybaz());
+		internal static readonly string InfoHasNotRequested = Conversions.ToString(ResourceStrings.gybba());
+		internal static readonly string InfoHasRequested = Conversions.ToString(ResourceStrings.gybbb());
+		internal static readonly string InfoImg = Conversions.ToString(ResourceStrings.gybbc());
+		internal static readonly string InfoMemo = Conversions.ToString(ResourceStrings.gybbd());
+		internal static readonly string InfoMemoDen = Conversions.ToString(ResourceStrings.gybbe());
+		internal static readonly string InfoMov = Conversions.ToString(ResourceStrings.gybbf());
+		internal static readonly string InfoNekoExamDen = Conversions.ToString(ResourceStrings.gybbg());
+		internal static readonly string InfoNomiDen = Conversions.ToString(ResourceStrings.gybbh());
+		internal static readonly string InfoNyoExamDen = Conversions.ToString(ResourceStrings.gybbi());
+		internal static readonly string InfoPdf = Conversions.ToString(ResourceStrings.gybbj());
+		internal static readonly string InfoSOPADen = Conversions.ToString(ResourceStrings.gybbk());
+		internal static readonly string InfoTreatDen = Conversions.ToString(ResourceStrings.gybbl());
+		internal static readonly string InfoVacDen = Conversions.ToString(ResourceStrings.gybbm());
+		internal static readonly string KeyBenExam = Conversions.ToString(ResourceStrings.gybbn());
+		internal static readonly string KeyBloodExam = Conversions.ToString(ResourceStrings.gybbo());
+		internal static readonly string KeyEtcExam = Conversions.ToString(ResourceStrings.gybbp());
+		internal static readonly string KeyFilaExam = Conversions.ToString(ResourceStrings.gybbq());
+		internal static readonly string KeyFilaria = Conversions.ToString(ResourceStrings.gybbr());
+		internal static readonly string KeyKyoken = Conversions.ToString(ResourceStrings.gybbs());
+		internal static readonly string KeyMemo = Conversions.ToString(ResourceStrings.gybbt());
+		internal static readonly string KeyNekoExam = Conversions.ToString(ResourceStrings.gybbu());
+		internal static readonly string KeyNomi = Conversions.ToString(ResourceStrings.gybbv());
+		internal static readonly string KeyNyoExam = Conversions.ToString(ResourceStrings.gybbw());
+		internal static readonly string KeySoap = Conversions.ToString(ResourceStrings.gybbx());
+		internal static readonly string KeyTreat = Conversions.ToString(ResourceStrings.gybby());
+		internal static readonly string KeyVaccine = Conversions.ToString(ResourceStrings.gybbz());
+		internal static readonly string MsgLoadError = Conversions.ToString(ResourceStrings.gybca());
+		internal static readonly string SchemaJoin = Conversions.ToString(ResourceStrings.gybcb());
+		internal static readonly string SchemaLevel = Conversions.ToString(ResourceStrings.gybcc());
+		internal static readonly string SchemaRegDate = Conversions.ToString(ResourceStrings.gybcd());
+		internal static readonly string SchemaStaff = Conversions.ToString(ResourceStrings.gybce());
+		internal static readonly string SchemaTail = Conversions.ToString(ResourceStrings.gybcf());
+		internal static readonly string SchemaWhere = Conversions.ToString(ResourceStrings.gybcg());
+		internal static readonly string SqlEnd = ";";
+		internal static readonly string SqlFrom = " FROM ";
+		internal static readonly string SqlSelect = "SELECT ";
+		internal static readonly string SqlSelectAllFrom = "SELECT * FROM ";
+		internal static readonly string SqlWhereId = Conversions.ToString(ResourceStrings.gybch());
+		internal static readonly string TitleError = Conversions.ToString(ResourceStrings.gybci());
+		internal static readonly string TypeNameBytes = "System.Byte[]";
+		internal static readonly string TypeNameNumber = "System.Int32";
+		internal static readonly string TypeNameString = "System.String";
+		internal static readonly string WhereBenExam = Conversions.ToString(ResourceStrings.gybcj());
+		internal static readonly string WhereBloodExam = Conversions.ToString(ResourceStrings.gybck());
+		internal static readonly string WhereEtcExam = Conversions.ToString(ResourceStrings.gybcl());
+		internal static readonly string WhereFilaExam = Conversions.ToString(ResourceStrings.gybcm());
+		internal static readonly string WhereFilaria = Conversions.ToString(ResourceStrings.gybcn());
+		internal static readonly string WhereKyoken = Conversions.ToString(ResourceStrings.gybco());
+		internal static readonly string WhereMemo = Conversions.ToString(ResourceStrings.gybcp());
+		internal static readonly string WhereNekoExam = Conversions.ToString(ResourceStrings.gybcq());
+		internal static readonly string WhereNomi = Conversions.ToString(ResourceStrings.gybcr());
+		internal static readonly string WhereNyoExam = Conversions.ToString(ResourceStrings.gybcs());
+		internal static readonly string WhereSoap = Conversions.ToString(ResourceStrings.gybct());
+		internal static readonly string WhereTreat = Conversions.ToString(ResourceStrings.gybcu());
+		internal static readonly string WhereVaccine = Conversions.ToString(ResourceStrings.gybcv());
+	}
+}

@@ -1,0 +1,17 @@
+namespace w
+{
+    /// <summary>
+    /// An overlay item of the karte screen (FormConsultHistory's muh and the mww list): wv draws it
+    /// again, bH releases it. No code creates one yet.
+    /// </summary>
+    internal class h
+    {
+        internal void wv()
+        {
+        }
+
+        internal void bH()
+        {
+        }
+    }
+}
