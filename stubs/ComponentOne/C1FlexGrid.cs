@@ -381,7 +381,37 @@ namespace C1.Win.C1FlexGrid
 		public CellStyleCollection Styles { get; private set; }
 		public CellRangeCollection MergedRanges { get; private set; }
 		public GridGlyphs Glyphs { get; private set; }
-		public string ColumnInfo { get; set; }
+		public string ColumnInfo { get { return _columnInfo; } set { _columnInfo = value; ApplyColumnInfo(value); } }
+		private string _columnInfo;
+
+		// "count,fixed,…,defaultWidth,Columns:0{Name:"x";Caption:"X";Width:80;Visible:False;DataType:System.Boolean;}\t1{…}"
+		private void ApplyColumnInfo(string info)
+		{
+			if (string.IsNullOrEmpty(info)) return;
+			int at = info.IndexOf("Columns:", StringComparison.Ordinal);
+			string[] head = (at < 0 ? info : info.Substring(0, at)).Split(',');
+			int n;
+			if (head.Length > 0 && int.TryParse(head[0], out n)) Cols.Count = n;
+			if (head.Length > 1 && int.TryParse(head[1], out n)) Cols.Fixed = n;
+			if (at < 0) return;
+			foreach (string part in info.Substring(at + 8).Split('\t'))
+			{
+				int open = part.IndexOf('{');
+				if (open < 0 || !int.TryParse(part.Substring(0, open), out n) || n >= Cols.Count) continue;
+				Column col = Cols[n];
+				foreach (string item in part.Substring(open + 1).TrimEnd('}').Split(';'))
+				{
+					int colon = item.IndexOf(':');
+					if (colon < 0) continue;
+					string key = item.Substring(0, colon).Trim(), val = item.Substring(colon + 1).Trim().Trim('"');
+					if (key == "Name") col.Name = val;
+					else if (key == "Caption") col.Caption = val;
+					else if (key == "Width" && int.TryParse(val, out int w)) col.Width = w;
+					else if (key == "Visible") col.Visible = !val.Equals("False", StringComparison.OrdinalIgnoreCase);
+					else if (key == "DataType") col.DataType = Type.GetType(val);
+				}
+			}
+		}
 		public string StyleInfo { get; set; }
 		public ScrollFlags ScrollOptions { get; set; }
 		public ScrollBars ScrollBars { get { return _scrollBars; } set { _scrollBars = value; Relayout(); } }

@@ -1,5 +1,5 @@
 Namespace Global.W
-Partial Friend Class ad
+Partial Friend Class ClsConst
 
     ''' <summary>
     ''' メインデータベースへの接続文字列 (W と同じ)
