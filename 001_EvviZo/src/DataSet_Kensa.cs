@@ -19,6 +19,8 @@ namespace EvviZo
         public string kensa_typical_category;
 
         internal string kensa_typical_id;
+        // The key of the saved blood-test record (its row's key column), read back when an edit is saved.
+        internal string a;
         /// <summary>
         /// Every string field starts as "" and the list starts empty, so readers can skip null
         /// checks; kensa_sp1_8 is not set here and stays null.

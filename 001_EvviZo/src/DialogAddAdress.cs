@@ -1,7 +1,7 @@
 using System;
 using System.Linq;
 using VB = Microsoft.VisualBasic.CompilerServices;
-using static w.ac;
+using static App.Settings.AppConfig;
 using g;
 using System.Data;
 

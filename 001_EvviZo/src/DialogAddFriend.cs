@@ -3,6 +3,7 @@ using VBA = Microsoft.VisualBasic;
 using System;
 using System.Data.SqlClient;
 using static w.ac;
+using static App.Settings.AppConfig;
 
 namespace EvviZo
 {

@@ -404,6 +404,56 @@ namespace EvviZo
 
 		private void DialogBenExamAddEdit_Load(object sender, EventArgs e)
 		{
+			if (mode == MODE_EDIT)
+			{
+				ben_exam_date = ds_data.ben_exam_date;
+				setSelectRButton(ds_data.parasite_1, pnl_parasite_1);
+				setSelectRButton(ds_data.parasite_2, pnl_parasite_2);
+				setSelectRButton(ds_data.digest, pnl_digest);
+				setSelectRButton(ds_data.ent_bact, pnl_ent_bact);
+				tbx_parasite_1.Text = ds_data.parasite_1_co;
+				tbx_parasite_2.Text = ds_data.parasite_2_co;
+				tbx_digest.Text = ds_data.digest_co;
+				tbx_ent_bact.Text = ds_data.ent_bact_co;
+				tbx_notes.Text = ds_data.notes;
+				rbtn_abnormal.Checked = ds_data.is_abnormal;
+				rbtn_normal.Checked = !ds_data.is_abnormal;
+			}
+			lbl_ben_exam_date.Text = ben_exam_date;
+			btn_add.Visible = mode == MODE_NEW;
+			btn_edit.Visible = mode == MODE_EDIT;
+			is_loaded = true;
+		}
+
+		/// <summary>
+		/// Set when the karte is to show the saved record once the dialog has closed.
+		/// </summary>
+		internal bool ajw;
+
+		/// <summary>
+		/// A result can be saved once the exam has a date.
+		/// </summary>
+		private bool checkInput()
+		{
+			return Information.IsDate(ben_exam_date);
+		}
+
+		/// <summary>
+		/// Copies the checked results and the comments into ds_data, which the karte writes from.
+		/// </summary>
+		private void writeSelectData()
+		{
+			ds_data.ben_exam_date = ben_exam_date;
+			ds_data.parasite_1 = getSelectRButton(pnl_parasite_1);
+			ds_data.parasite_2 = getSelectRButton(pnl_parasite_2);
+			ds_data.digest = getSelectRButton(pnl_digest);
+			ds_data.ent_bact = getSelectRButton(pnl_ent_bact);
+			ds_data.parasite_1_co = tbx_parasite_1.Text;
+			ds_data.parasite_2_co = tbx_parasite_2.Text;
+			ds_data.digest_co = tbx_digest.Text;
+			ds_data.ent_bact_co = tbx_ent_bact.Text;
+			ds_data.notes = tbx_notes.Text;
+			ds_data.is_abnormal = rbtn_abnormal.Checked;
 		}
 	}
 }

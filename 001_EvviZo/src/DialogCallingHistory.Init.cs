@@ -101,7 +101,7 @@ namespace EvviZo
 			//
 			// btn_dummy
 			//
-			this.btn_dummy.Location = new Point(12, 500);
+			this.btn_dummy.Location = new Point(588, 12);
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(120, 24);
 			this.btn_dummy.Text = "";
@@ -111,7 +111,7 @@ namespace EvviZo
 			//
 			// btn_load_aloha_mem
 			//
-			this.btn_load_aloha_mem.Location = new Point(12, 532);
+			this.btn_load_aloha_mem.Location = new Point(588, 44);
 			this.btn_load_aloha_mem.Name = "btn_load_aloha_mem";
 			this.btn_load_aloha_mem.Size = new Size(120, 24);
 			this.btn_load_aloha_mem.Text = "アローハ履歴読込";
@@ -120,21 +120,21 @@ namespace EvviZo
 			//
 			// lbl_nd_progress
 			//
-			this.lbl_nd_progress.Location = new Point(12, 564);
+			this.lbl_nd_progress.Location = new Point(588, 76);
 			this.lbl_nd_progress.Name = "lbl_nd_progress";
 			this.lbl_nd_progress.Size = new Size(240, 20);
 			this.Controls.Add(this.lbl_nd_progress);
 			//
 			// pnl_aloha_3min
 			//
-			this.pnl_aloha_3min.Location = new Point(12, 872);
+			this.pnl_aloha_3min.Location = new Point(588, 384);
 			this.pnl_aloha_3min.Name = "pnl_aloha_3min";
 			this.pnl_aloha_3min.Size = new Size(200, 8);
 			this.Controls.Add(this.pnl_aloha_3min);
 			//
 			// Panel1
 			//
-			this.Panel1.Location = new Point(12, 888);
+			this.Panel1.Location = new Point(588, 400);
 			this.Panel1.Name = "Panel1";
 			this.Panel1.Size = new Size(200, 8);
 			this.Controls.Add(this.Panel1);
@@ -143,7 +143,7 @@ namespace EvviZo
 			//
 			this.AutoScaleDimensions = new SizeF(6F, 12F);
 			this.AutoScaleMode = AutoScaleMode.Font;
-			this.ClientSize = new Size(584, 916);
+			this.ClientSize = new Size(1160, 512);
 			this.Name = "DialogCallingHistory";
 			this.StartPosition = FormStartPosition.CenterParent;
 			this.Text = "着信履歴";

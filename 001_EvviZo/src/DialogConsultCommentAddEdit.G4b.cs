@@ -217,10 +217,43 @@ namespace EvviZo
 
 		private void DialogConsultCommentAddEdit_Load(object sender, EventArgs e)
 		{
+			btn_add.Visible = m_mode == MODE_ADD;
+			btn_edit.Visible = m_mode == MODE_EDIT;
+			if (m_mode == MODE_EDIT)
+			{
+				if (co_ds.subject_idx >= 0 && co_ds.subject_idx < cbbx_subject.Items.Count)
+				{
+					cbbx_subject.SelectedIndex = co_ds.subject_idx;
+				}
+				else
+				{
+					cbbx_subject.Text = co_ds.subject;
+				}
+				cbx_op.Checked = co_ds.is_op;
+				cbx_anesthesia.Checked = co_ds.is_anesthesia;
+				tbx_anamnesis.Text = co_ds.anamnesis;
+				tbx_comment.Text = co_ds.comment;
+				cbx_update_lastvisit.Checked = co_ds.is_update_lastvisit;
+			}
 		}
 
 		private void cbbx_subject_KeyPress(object sender, KeyPressEventArgs e)
 		{
+		}
+
+		/// <summary>
+		/// Copies the entries into co_ds, which the karte writes from.
+		/// </summary>
+		private void StoreInput()
+		{
+			co_ds.comment_date = m_comment_date;
+			co_ds.subject_idx = cbbx_subject.SelectedIndex;
+			co_ds.subject = cbbx_subject.Text;
+			co_ds.is_op = cbx_op.Checked;
+			co_ds.is_anesthesia = cbx_anesthesia.Checked;
+			co_ds.anamnesis = tbx_anamnesis.Text;
+			co_ds.comment = tbx_comment.Text;
+			co_ds.is_update_lastvisit = cbx_update_lastvisit.Checked;
 		}
 	}
 }

@@ -2627,8 +2627,8 @@ namespace EvviZo
 
         private void ShowNotice(string message)
         {
-            global::w.ac.a = new FormNotice(message);
-            global::w.ac.a.Show();
+            global::w.e.frm_notice = new FormNotice(message);
+            global::w.e.frm_notice.Show();
             base.Activate();
         }
 

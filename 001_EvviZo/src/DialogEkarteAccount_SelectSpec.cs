@@ -14,7 +14,7 @@ namespace EvviZo
         {
             // The new button yields EditSpec, not AddSpec, and only when the active chart number
             // is in error status; otherwise the click closes as Cancel.
-            if (global::My.MyProject.Forms.MDIParentStart.childFormConsultHistory.sub_check_active_chart_num_in_error_status() == true)
+            if (global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.sub_check_active_chart_num_in_error_status() == true)
             {
                 returnCode = ResultCode.EditSpec;
                 this.Close();
@@ -29,7 +29,7 @@ namespace EvviZo
         private void btn_add_Click(object sender, EventArgs e)
         {
             // Same check as btn_new_Click, but success yields AddSpec.
-            if (global::My.MyProject.Forms.MDIParentStart.childFormConsultHistory.sub_check_active_chart_num_in_error_status() == true)
+            if (global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.sub_check_active_chart_num_in_error_status() == true)
             {
                 returnCode = ResultCode.AddSpec;
                 this.Close();

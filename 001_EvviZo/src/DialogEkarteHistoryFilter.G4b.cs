@@ -163,6 +163,40 @@ namespace EvviZo
 
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			CheckBox[] boxes = FilterBoxes();
+			for (int i = 0; i < boxes.Length && disp_ary != null && i < disp_ary.Length; i++)
+			{
+				disp_ary[i] = boxes[i].Checked;
+			}
+			is_disp_all = cbx_all.Checked;
+			DialogResult = DialogResult.OK;
+			CloseDialog();
+		}
+
+		// The kinds of history entries, in the order of the caller's disp_ary.
+		private CheckBox[] FilterBoxes()
+		{
+			return new CheckBox[] { cbx_soap, cbx_med_rec, cbx_memo, cbx_treat, cbx_prescription, cbx_exam, cbx_pvnt };
+		}
+
+		/// <summary>
+		/// Opens at the caller's position with the current choice, then unfolds downwards.
+		/// </summary>
+		private void InitDisplay()
+		{
+			StartPosition = FormStartPosition.Manual;
+			Location = start_pos;
+			cbx_all.Checked = is_disp_all;
+			CheckBox[] boxes = FilterBoxes();
+			for (int i = 0; i < boxes.Length && disp_ary != null && i < disp_ary.Length; i++)
+			{
+				boxes[i].Checked = disp_ary[i];
+			}
+			anim_target_height = Height;
+			anim_step = Math.Max(1, anim_target_height / 6);
+			Height = anim_step;
+			anim_timer.Interval = 15;
+			anim_timer.Start();
 		}
 	}
 }

@@ -109,14 +109,42 @@ namespace EvviZo
 
 		private void c1fg_title_DoubleClick(object sender, EventArgs e)
 		{
+			c1fg_title_SelChange(sender, e);
+			btn_paste_Click(sender, e);
 		}
 
 		private void c1fg_title_SelChange(object sender, EventArgs e)
 		{
+			int row = c1fg_title.Row;
+			if (row >= 1 && row - 1 < _templateTable.Rows.Count)
+			{
+				_displayTextBox.Text = Conversions.ToString(_templateTable.Rows[row - 1][2]);
+			}
 		}
 
 		private void DialogEkarteInquiryTpl_Shown(object sender, EventArgs e)
 		{
+		}
+
+		// One column of template titles below a header row.
+		private void InitializeGrid()
+		{
+			c1fg_title.Cols.Count = 1;
+			c1fg_title.Cols.Fixed = 0;
+			c1fg_title.Rows.Count = 1;
+			c1fg_title.Rows.Fixed = 1;
+			c1fg_title.AllowEditing = false;
+			c1fg_title.ExtendLastCol = true;
+		}
+
+		// The titles of the loaded templates (their second column), in the order read.
+		private void ShowTemplateTitles()
+		{
+			c1fg_title.Rows.Count = _templateTable.Rows.Count + 1;
+			for (int i = 0; i < _templateTable.Rows.Count; i++)
+			{
+				c1fg_title[i + 1, 0] = _templateTable.Rows[i][1];
+			}
 		}
 	}
 }

@@ -161,6 +161,57 @@ namespace EvviZo
 			this.MaximizeBox = false;
 			this.MinimizeBox = false;
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			//
+			// The message panel holds the icon and the two messages; the group holds the folded and the
+			// unfolded unlock part, one visible at a time.
+			//
+			this.Panel1.Controls.Add(this.pbx_icon);
+			this.Panel1.Controls.Add(this.lbl_msg1);
+			this.Panel1.Controls.Add(this.lbl_msg2);
+			this.Panel1.Location = new System.Drawing.Point(12, 12);
+			this.Panel1.Size = new System.Drawing.Size(380, 90);
+			this.pbx_icon.Location = new System.Drawing.Point(12, 20);
+			this.pbx_icon.Size = new System.Drawing.Size(32, 32);
+			this.pbx_icon.Image = System.Drawing.SystemIcons.Warning.ToBitmap();
+			this.lbl_msg1.Location = new System.Drawing.Point(56, 12);
+			this.lbl_msg1.Size = new System.Drawing.Size(312, 30);
+			this.lbl_msg2.Location = new System.Drawing.Point(56, 48);
+			this.lbl_msg2.Size = new System.Drawing.Size(312, 30);
+			this.GroupBox1.Controls.Add(this.pnl_closed);
+			this.GroupBox1.Controls.Add(this.pnl_opened);
+			this.GroupBox1.Location = new System.Drawing.Point(12, 108);
+			this.GroupBox1.Size = new System.Drawing.Size(380, 130);
+			this.pnl_closed.Controls.Add(this.lbl_open);
+			this.pnl_closed.Location = new System.Drawing.Point(6, 16);
+			this.pnl_closed.Size = new System.Drawing.Size(368, 28);
+			this.lbl_open.Cursor = System.Windows.Forms.Cursors.Hand;
+			this.lbl_open.Location = new System.Drawing.Point(4, 4);
+			this.lbl_open.Size = new System.Drawing.Size(360, 20);
+			this.pnl_opened.Controls.Add(this.lbl_close);
+			this.pnl_opened.Controls.Add(this.gbx_deposit);
+			this.pnl_opened.Location = new System.Drawing.Point(6, 16);
+			this.pnl_opened.Size = new System.Drawing.Size(368, 108);
+			this.pnl_opened.Visible = false;
+			this.lbl_close.Cursor = System.Windows.Forms.Cursors.Hand;
+			this.lbl_close.Location = new System.Drawing.Point(4, 4);
+			this.lbl_close.Size = new System.Drawing.Size(360, 20);
+			this.gbx_deposit.Controls.Add(this.Label2);
+			this.gbx_deposit.Controls.Add(this.lbl_warn);
+			this.gbx_deposit.Controls.Add(this.btn_unlock);
+			this.gbx_deposit.Location = new System.Drawing.Point(4, 26);
+			this.gbx_deposit.Size = new System.Drawing.Size(360, 78);
+			this.Label2.Location = new System.Drawing.Point(8, 16);
+			this.Label2.Size = new System.Drawing.Size(240, 20);
+			this.lbl_warn.ForeColor = System.Drawing.Color.Red;
+			this.lbl_warn.Location = new System.Drawing.Point(8, 40);
+			this.lbl_warn.Size = new System.Drawing.Size(240, 30);
+			this.btn_unlock.Location = new System.Drawing.Point(258, 30);
+			this.btn_unlock.Size = new System.Drawing.Size(94, 28);
+			this.btn_close.DialogResult = System.Windows.Forms.DialogResult.Cancel;
+			this.btn_close.Location = new System.Drawing.Point(298, 248);
+			this.btn_dummy.Location = new System.Drawing.Point(-100, -100);
+			this.CancelButton = this.btn_close;
+			this.ClientSize = new System.Drawing.Size(404, 288);
 			this.Name = "DialogEkarteLock";
 			this.Panel1.ResumeLayout(false);
 			this.pnl_closed.ResumeLayout(false);
@@ -172,18 +223,34 @@ namespace EvviZo
 
 		private void lbl_open_Click(object sender, EventArgs e)
 		{
+			pnl_closed.Visible = false;
+			pnl_opened.Visible = true;
 		}
 
 		private void lbl_close_Click(object sender, EventArgs e)
 		{
+			pnl_opened.Visible = false;
+			pnl_closed.Visible = true;
 		}
 
 		private void DialogEkarteLock_Load(object sender, EventArgs e)
 		{
+			// Names the PC that holds the karte and the pet.
+			lbl_msg1.Text = _pcNickname;
+			lbl_msg2.Text = _petName;
+			pnl_opened.Visible = false;
+			pnl_closed.Visible = true;
 		}
 
 		private void DialogEkarteLock_Shown(object sender, EventArgs e)
 		{
+			btn_dummy.Focus();
+		}
+
+		// The name the karte reads for Unlocked.
+		internal bool but
+		{
+			get { return Unlocked; }
 		}
 	}
 }

@@ -39,6 +39,41 @@ namespace EvviZo
 			this.cbbx_cate_mid = new ComboBox();
 			this.btn_undo = new Button();
 			this.btn_add_select_date = new Button();
+			this.pnl_none_today = new Panel();
+			this.pnl_item_list = new Panel();
+			this.pnl_medical_record_ls = new Panel();
+			this.pnl_medical_record_data = new Panel();
+			this.pnl_btns = new Panel();
+			this.btn_ok = new Button();
+			this.Label1 = new Label();
+			this.Label2 = new Label();
+			this.GroupBox1 = new GroupBox();
+			this.Label4 = new Label();
+			this.Label14 = new Label();
+			this.Label13 = new Label();
+			this.Label12 = new Label();
+			this.Label11 = new Label();
+			this.Label10 = new Label();
+			this.Label9 = new Label();
+			this.Label8 = new Label();
+			this.Label7 = new Label();
+			this.gbx_add_consult = new GroupBox();
+			this.Label48 = new Label();
+			this.Label33 = new Label();
+			this.lbl_msg_nonkarte = new Label();
+			this.Label3 = new Label();
+			this.lbl_msg1 = new Label();
+			this.lbl_attending = new Label();
+			this.lbl_msg2 = new Label();
+			this.Label5 = new Label();
+			this.lbl_consult_date = new Label();
+			this.pnl_none_today.SuspendLayout();
+			this.pnl_item_list.SuspendLayout();
+			this.pnl_medical_record_ls.SuspendLayout();
+			this.pnl_medical_record_data.SuspendLayout();
+			this.pnl_btns.SuspendLayout();
+			this.GroupBox1.SuspendLayout();
+			this.gbx_add_consult.SuspendLayout();
 			this.SuspendLayout();
 			//
 			// btn_cancel
@@ -126,7 +161,7 @@ namespace EvviZo
 			//
 			// btn_add_consult_today
 			//
-			this.btn_add_consult_today.Location = new System.Drawing.Point(178, 458);
+			this.btn_add_consult_today.Location = new System.Drawing.Point(6, 18);
 			this.btn_add_consult_today.Name = "btn_add_consult_today";
 			this.btn_add_consult_today.Size = new System.Drawing.Size(88, 28);
 			this.btn_add_consult_today.TabIndex = 11;
@@ -135,7 +170,7 @@ namespace EvviZo
 			//
 			// btn_consulthistory_add_select_date
 			//
-			this.btn_consulthistory_add_select_date.Location = new System.Drawing.Point(272, 458);
+			this.btn_consulthistory_add_select_date.Location = new System.Drawing.Point(178, 458);
 			this.btn_consulthistory_add_select_date.Name = "btn_consulthistory_add_select_date";
 			this.btn_consulthistory_add_select_date.Size = new System.Drawing.Size(88, 28);
 			this.btn_consulthistory_add_select_date.TabIndex = 12;
@@ -143,7 +178,7 @@ namespace EvviZo
 			//
 			// btn_consult_del
 			//
-			this.btn_consult_del.Location = new System.Drawing.Point(366, 458);
+			this.btn_consult_del.Location = new System.Drawing.Point(272, 458);
 			this.btn_consult_del.Name = "btn_consult_del";
 			this.btn_consult_del.Size = new System.Drawing.Size(88, 28);
 			this.btn_consult_del.TabIndex = 13;
@@ -151,14 +186,14 @@ namespace EvviZo
 			//
 			// c1tbx_time
 			//
-			this.c1tbx_time.Location = new System.Drawing.Point(460, 458);
+			this.c1tbx_time.Location = new System.Drawing.Point(366, 458);
 			this.c1tbx_time.Name = "c1tbx_time";
 			this.c1tbx_time.Size = new System.Drawing.Size(160, 23);
 			this.c1tbx_time.TabIndex = 14;
 			//
 			// btn_close
 			//
-			this.btn_close.Location = new System.Drawing.Point(626, 458);
+			this.btn_close.Location = new System.Drawing.Point(532, 458);
 			this.btn_close.Name = "btn_close";
 			this.btn_close.Size = new System.Drawing.Size(88, 28);
 			this.btn_close.TabIndex = 15;
@@ -167,7 +202,7 @@ namespace EvviZo
 			//
 			// btn_edit
 			//
-			this.btn_edit.Location = new System.Drawing.Point(12, 492);
+			this.btn_edit.Location = new System.Drawing.Point(626, 458);
 			this.btn_edit.Name = "btn_edit";
 			this.btn_edit.Size = new System.Drawing.Size(88, 28);
 			this.btn_edit.TabIndex = 16;
@@ -176,7 +211,7 @@ namespace EvviZo
 			//
 			// btn_now
 			//
-			this.btn_now.Location = new System.Drawing.Point(106, 492);
+			this.btn_now.Location = new System.Drawing.Point(12, 492);
 			this.btn_now.Name = "btn_now";
 			this.btn_now.Size = new System.Drawing.Size(88, 28);
 			this.btn_now.TabIndex = 17;
@@ -184,7 +219,7 @@ namespace EvviZo
 			//
 			// btn_add
 			//
-			this.btn_add.Location = new System.Drawing.Point(200, 492);
+			this.btn_add.Location = new System.Drawing.Point(106, 492);
 			this.btn_add.Name = "btn_add";
 			this.btn_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_add.TabIndex = 18;
@@ -193,14 +228,14 @@ namespace EvviZo
 			//
 			// cbbx_cate_mid
 			//
-			this.cbbx_cate_mid.Location = new System.Drawing.Point(294, 492);
+			this.cbbx_cate_mid.Location = new System.Drawing.Point(200, 492);
 			this.cbbx_cate_mid.Name = "cbbx_cate_mid";
 			this.cbbx_cate_mid.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_cate_mid.TabIndex = 19;
 			//
 			// btn_undo
 			//
-			this.btn_undo.Location = new System.Drawing.Point(460, 492);
+			this.btn_undo.Location = new System.Drawing.Point(366, 492);
 			this.btn_undo.Name = "btn_undo";
 			this.btn_undo.Size = new System.Drawing.Size(88, 28);
 			this.btn_undo.TabIndex = 20;
@@ -208,18 +243,220 @@ namespace EvviZo
 			//
 			// btn_add_select_date
 			//
-			this.btn_add_select_date.Location = new System.Drawing.Point(554, 492);
+			this.btn_add_select_date.Location = new System.Drawing.Point(460, 492);
 			this.btn_add_select_date.Name = "btn_add_select_date";
 			this.btn_add_select_date.Size = new System.Drawing.Size(88, 28);
 			this.btn_add_select_date.TabIndex = 21;
 			this.btn_add_select_date.Text = "追加";
 			this.btn_add_select_date.UseVisualStyleBackColor = true;
 			//
+			// pnl_none_today
+			//
+			this.pnl_none_today.Location = new System.Drawing.Point(554, 492);
+			this.pnl_none_today.Name = "pnl_none_today";
+			this.pnl_none_today.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_item_list
+			//
+			this.pnl_item_list.Location = new System.Drawing.Point(12, 618);
+			this.pnl_item_list.Name = "pnl_item_list";
+			this.pnl_item_list.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_medical_record_ls
+			//
+			this.pnl_medical_record_ls.Location = new System.Drawing.Point(218, 618);
+			this.pnl_medical_record_ls.Name = "pnl_medical_record_ls";
+			this.pnl_medical_record_ls.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_medical_record_data
+			//
+			this.pnl_medical_record_data.Location = new System.Drawing.Point(424, 618);
+			this.pnl_medical_record_data.Name = "pnl_medical_record_data";
+			this.pnl_medical_record_data.Size = new System.Drawing.Size(200, 120);
+			//
+			// pnl_btns
+			//
+			this.pnl_btns.Location = new System.Drawing.Point(12, 744);
+			this.pnl_btns.Name = "pnl_btns";
+			this.pnl_btns.Size = new System.Drawing.Size(200, 120);
+			//
+			// btn_ok
+			//
+			this.btn_ok.Location = new System.Drawing.Point(218, 744);
+			this.btn_ok.Name = "btn_ok";
+			this.btn_ok.Size = new System.Drawing.Size(88, 28);
+			this.btn_ok.TabIndex = 27;
+			this.btn_ok.Text = "OK";
+			this.btn_ok.UseVisualStyleBackColor = true;
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(312, 744);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label2
+			//
+			this.Label2.Location = new System.Drawing.Point(418, 744);
+			this.Label2.Name = "Label2";
+			this.Label2.Size = new System.Drawing.Size(100, 20);
+			//
+			// GroupBox1
+			//
+			this.GroupBox1.Location = new System.Drawing.Point(524, 744);
+			this.GroupBox1.Name = "GroupBox1";
+			this.GroupBox1.Size = new System.Drawing.Size(200, 120);
+			this.GroupBox1.TabStop = false;
+			//
+			// Label4
+			//
+			this.Label4.Location = new System.Drawing.Point(12, 870);
+			this.Label4.Name = "Label4";
+			this.Label4.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label14
+			//
+			this.Label14.Location = new System.Drawing.Point(118, 870);
+			this.Label14.Name = "Label14";
+			this.Label14.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label13
+			//
+			this.Label13.Location = new System.Drawing.Point(224, 870);
+			this.Label13.Name = "Label13";
+			this.Label13.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label12
+			//
+			this.Label12.Location = new System.Drawing.Point(330, 870);
+			this.Label12.Name = "Label12";
+			this.Label12.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label11
+			//
+			this.Label11.Location = new System.Drawing.Point(436, 870);
+			this.Label11.Name = "Label11";
+			this.Label11.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label10
+			//
+			this.Label10.Location = new System.Drawing.Point(542, 870);
+			this.Label10.Name = "Label10";
+			this.Label10.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label9
+			//
+			this.Label9.Location = new System.Drawing.Point(648, 870);
+			this.Label9.Name = "Label9";
+			this.Label9.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label8
+			//
+			this.Label8.Location = new System.Drawing.Point(12, 896);
+			this.Label8.Name = "Label8";
+			this.Label8.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label7
+			//
+			this.Label7.Location = new System.Drawing.Point(118, 896);
+			this.Label7.Name = "Label7";
+			this.Label7.Size = new System.Drawing.Size(100, 20);
+			//
+			// gbx_add_consult
+			//
+			this.gbx_add_consult.Location = new System.Drawing.Point(224, 896);
+			this.gbx_add_consult.Name = "gbx_add_consult";
+			this.gbx_add_consult.Size = new System.Drawing.Size(372, 52);
+			this.gbx_add_consult.TabStop = false;
+			//
+			// Label48
+			//
+			this.Label48.Location = new System.Drawing.Point(602, 896);
+			this.Label48.Name = "Label48";
+			this.Label48.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label33
+			//
+			this.Label33.Location = new System.Drawing.Point(12, 954);
+			this.Label33.Name = "Label33";
+			this.Label33.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_msg_nonkarte
+			//
+			this.lbl_msg_nonkarte.Location = new System.Drawing.Point(118, 954);
+			this.lbl_msg_nonkarte.Name = "lbl_msg_nonkarte";
+			this.lbl_msg_nonkarte.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label3
+			//
+			this.Label3.Location = new System.Drawing.Point(224, 954);
+			this.Label3.Name = "Label3";
+			this.Label3.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_msg1
+			//
+			this.lbl_msg1.Location = new System.Drawing.Point(330, 954);
+			this.lbl_msg1.Name = "lbl_msg1";
+			this.lbl_msg1.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_attending
+			//
+			this.lbl_attending.Location = new System.Drawing.Point(436, 954);
+			this.lbl_attending.Name = "lbl_attending";
+			this.lbl_attending.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_msg2
+			//
+			this.lbl_msg2.Location = new System.Drawing.Point(542, 954);
+			this.lbl_msg2.Name = "lbl_msg2";
+			this.lbl_msg2.Size = new System.Drawing.Size(100, 20);
+			//
+			// Label5
+			//
+			this.Label5.Location = new System.Drawing.Point(648, 954);
+			this.Label5.Name = "Label5";
+			this.Label5.Size = new System.Drawing.Size(100, 20);
+			//
+			// lbl_consult_date
+			//
+			this.lbl_consult_date.Location = new System.Drawing.Point(12, 980);
+			this.lbl_consult_date.Name = "lbl_consult_date";
+			this.lbl_consult_date.Size = new System.Drawing.Size(100, 20);
+			this.gbx_add_consult.Controls.Add(this.btn_add_consult_today);
+			//
 			// DialogEkarteMedicalRecord
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 532);
+			this.ClientSize = new System.Drawing.Size(820, 1012);
+			this.Controls.Add(this.lbl_consult_date);
+			this.Controls.Add(this.Label5);
+			this.Controls.Add(this.lbl_msg2);
+			this.Controls.Add(this.lbl_attending);
+			this.Controls.Add(this.lbl_msg1);
+			this.Controls.Add(this.Label3);
+			this.Controls.Add(this.lbl_msg_nonkarte);
+			this.Controls.Add(this.Label33);
+			this.Controls.Add(this.Label48);
+			this.Controls.Add(this.gbx_add_consult);
+			this.Controls.Add(this.Label7);
+			this.Controls.Add(this.Label8);
+			this.Controls.Add(this.Label9);
+			this.Controls.Add(this.Label10);
+			this.Controls.Add(this.Label11);
+			this.Controls.Add(this.Label12);
+			this.Controls.Add(this.Label13);
+			this.Controls.Add(this.Label14);
+			this.Controls.Add(this.Label4);
+			this.Controls.Add(this.GroupBox1);
+			this.Controls.Add(this.Label2);
+			this.Controls.Add(this.Label1);
+			this.Controls.Add(this.btn_ok);
+			this.Controls.Add(this.pnl_btns);
+			this.Controls.Add(this.pnl_medical_record_data);
+			this.Controls.Add(this.pnl_medical_record_ls);
+			this.Controls.Add(this.pnl_item_list);
+			this.Controls.Add(this.pnl_none_today);
 			this.Controls.Add(this.btn_add_select_date);
 			this.Controls.Add(this.btn_undo);
 			this.Controls.Add(this.cbbx_cate_mid);
@@ -230,7 +467,6 @@ namespace EvviZo
 			this.Controls.Add(this.c1tbx_time);
 			this.Controls.Add(this.btn_consult_del);
 			this.Controls.Add(this.btn_consulthistory_add_select_date);
-			this.Controls.Add(this.btn_add_consult_today);
 			this.Controls.Add(this.tbx_bt);
 			this.Controls.Add(this.tbx_bw);
 			this.Controls.Add(this.tbx_p_rate);
@@ -247,6 +483,13 @@ namespace EvviZo
 			this.MinimizeBox = false;
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogEkarteMedicalRecord";
+			this.pnl_none_today.ResumeLayout(false);
+			this.pnl_item_list.ResumeLayout(false);
+			this.pnl_medical_record_ls.ResumeLayout(false);
+			this.pnl_medical_record_data.ResumeLayout(false);
+			this.pnl_btns.ResumeLayout(false);
+			this.GroupBox1.ResumeLayout(false);
+			this.gbx_add_consult.ResumeLayout(false);
 			this.ResumeLayout(false);
 		}
 
@@ -256,6 +499,11 @@ namespace EvviZo
 
 		private void btn_add_consult_today_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			add_today();
 		}
 
 		private void btn_consulthistory_add_select_date_Click(object sender, EventArgs e)
@@ -296,6 +544,7 @@ namespace EvviZo
 
 		private void Form_Load(object sender, EventArgs e)
 		{
+			load_from_db();
 		}
 
 		private void btn_cancel_Click(object sender, EventArgs e)
@@ -330,6 +579,70 @@ namespace EvviZo
 
 		private void c1fg_term_list_Leave(object sender, EventArgs e)
 		{
+		}
+
+		// 1 while nothing is changed, 3 once an entry is edited: the OK button saves only then.
+		private int m_edit_state = 1;
+
+		private void set_edit_state(int state)
+		{
+			m_edit_state = state;
+			btn_ok.Enabled = state == 3;
+		}
+
+		/// <summary>医療記録を読み込み直す (the pet's medical-term rows, newest visit first)</summary>
+		private void load_from_db()
+		{
+			System.Data.DataTable dt = new System.Data.DataTable();
+			try
+			{
+				using (SqlDataAdapter da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_MEDICAL_TERM + (string)global::g.kk.ypz() + Conversions.ToString(pet_id), global::w.ac.Q))
+				{
+					da.Fill(dt);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show((string)global::g.kk.aguh() + ex.Message, (string)global::g.kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+			}
+			dt_categories = dt;
+			c1fg_medical_record.Rows.Count = c1fg_medical_record.Rows.Fixed + dt.Rows.Count;
+			c1fg_medical_record.Cols.Count = Math.Max(c1fg_medical_record.Cols.Count, dt.Columns.Count);
+			for (int r = 0; r < dt.Rows.Count; r++)
+			{
+				for (int c = 0; c < dt.Columns.Count; c++)
+				{
+					c1fg_medical_record[r + c1fg_medical_record.Rows.Fixed, c] = dt.Rows[r][c];
+				}
+			}
+			set_edit_state(1);
+		}
+
+		/// <summary>今日の来院を登録する</summary>
+		private void add_today()
+		{
+			add_new_consult_day(DateTime.Today.ToString("yyyy/MM/dd"));
+		}
+
+		/// <summary>指定日の来院を登録して (既にあればそのまま) 読み込み直す</summary>
+		private void add_new_consult_day(string consult_day)
+		{
+			try
+			{
+				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+				{
+					cn.Open();
+					SqlCommand cmd = cn.CreateCommand();
+					cmd.Transaction = cn.BeginTransaction();
+					get_consult_num(cmd, consult_day);
+					cmd.Transaction.Commit();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show((string)global::g.kk.anmd() + ex.Message, (string)global::g.kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+			}
+			load_from_db();
 		}
 	}
 }

@@ -1398,5 +1398,76 @@ namespace EvviZo
 		private void Fk(object sender, EventArgs e)
 		{
 		}
+
+		// The load steps of the form: phrases, medicines, then their efficacy kinds.
+		private void wcm()
+		{
+			LoadPhraseTables();
+		}
+
+		private void wct()
+		{
+			LoadMedicineTable();
+		}
+
+		private void wcp()
+		{
+			LoadEfficacyList();
+		}
+
+		// The efficacy kinds offered, the first (all) selected.
+		private void a(List<string> efficacyList)
+		{
+			cbbx_efficacy_type.Items.Clear();
+			cbbx_efficacy_type.Items.AddRange(efficacyList.ToArray());
+			if (cbbx_efficacy_type.Items.Count > 0)
+			{
+				cbbx_efficacy_type.SelectedIndex = 0;
+			}
+		}
+
+		/// <summary>
+		/// The medicine list shows the medicines of the chosen efficacy (all for the first entry).
+		/// </summary>
+		private void u()
+		{
+			if (_medicineTable == null)
+			{
+				return;
+			}
+			DataRow[] rows = cbbx_efficacy_type.SelectedIndex <= 0
+				? _medicineTable.Select(null, (string)global::g.kk.yqm())
+				: _medicineTable.Select((string)global::g.kk.yqm() + " = '" + cbbx_efficacy_type.Text.Replace("'", "''") + "'", (string)global::g.kk.yqm());
+			c1fg_medicine_list.Rows.Count = c1fg_medicine_list.Rows.Fixed + rows.Length;
+			c1fg_medicine_list.Cols.Count = Math.Max(c1fg_medicine_list.Cols.Count, _medicineTable.Columns.Count);
+			for (int r = 0; r < rows.Length; r++)
+			{
+				for (int c = 0; c < _medicineTable.Columns.Count; c++)
+				{
+					c1fg_medicine_list[r + c1fg_medicine_list.Rows.Fixed, c] = rows[r][c];
+				}
+			}
+		}
+
+		// The phrase of the grid's current cell goes into the box at its caret.
+		private void a(C1.Win.C1FlexGrid.C1FlexGrid grid, TextBoxBase box)
+		{
+			if (box == null || grid.Row < grid.Rows.Fixed || grid.Col < 0)
+			{
+				return;
+			}
+			box.SelectedText = Conversions.ToString(grid[grid.Row, grid.Col]);
+		}
+
+		// EM_GETLINECOUNT of the measuring box: its number of lines.
+		private static int a(IntPtr handle, int msg, int wParam, int lParam)
+		{
+			TextBoxBase box = Control.FromHandle(handle) as TextBoxBase;
+			if (box == null || msg != EM_GETLINECOUNT)
+			{
+				return 0;
+			}
+			return box.GetLineFromCharIndex(box.TextLength) + 1;
+		}
 	}
 }

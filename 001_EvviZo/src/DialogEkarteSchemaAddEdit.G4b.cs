@@ -1093,5 +1093,174 @@ namespace EvviZo
 		private void DialogEkarteSchemaAddEdit_Shown(object sender, EventArgs e)
 		{
 		}
+
+		/// <summary>
+		/// The drawing starts in select mode with the default pen, and the thumbnails of the
+		/// pet's own schema images are loaded.
+		/// </summary>
+		private void Initialize_Dialog()
+		{
+			Height = FORM_HEIGHT_1;
+			CurrentDrawMode = DrawMode.Select;
+			__AnnotationColor = Color.Red;
+			__VScrollBarValue = VSCROLLBAR_VALUE_DEFAULT;
+			bw_load_user_schema();
+			Show_Thumbnails(0);
+			Check_User_Image_Count();
+		}
+
+		/// <summary>
+		/// Shows the chosen schema (its thumbnail's picture) on the drawing canvas.
+		/// </summary>
+		private void Display_Schema()
+		{
+			if (CurrentPanel != null && CurrentPanel.PictureBox.BackgroundImage != null)
+			{
+				ImageKit1.Image = (Image)CurrentPanel.PictureBox.BackgroundImage.Clone();
+			}
+		}
+
+		/// <summary>
+		/// Reads the pet's own schema images (not deleted) from the schema table.
+		/// </summary>
+		private void bw_load_user_schema()
+		{
+			DataTable p_table = new DataTable();
+			try
+			{
+				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where pet_id = " + Conversions.ToString(__Pet_id) + " and del_flg = 0", global::w.ac.tsd))
+				{
+					p_adapter.Fill(p_table);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+			}
+			__SchemaList_User = p_table;
+		}
+
+		/// <summary>
+		/// One thumbnail per schema image (the images of the pet's own list, then of the whole
+		/// list), the given one selected.
+		/// </summary>
+		private void Show_Thumbnails(int p_index)
+		{
+			pnl_p1_thumbnail.Controls.Clear();
+			ControlList = new List<SchemaControl>();
+			foreach (DataTable p_table in new DataTable[] { __SchemaList_User, __SchemaList_All })
+			{
+				foreach (DataRow p_row in p_table.Rows)
+				{
+					Image p_image = null;
+					foreach (DataColumn p_col in p_table.Columns)
+					{
+						if (p_col.DataType == typeof(byte[]) && !Convert.IsDBNull(p_row[p_col]))
+						{
+							using (System.IO.MemoryStream p_stream = new System.IO.MemoryStream((byte[])p_row[p_col]))
+							{
+								p_image = Image.FromStream(p_stream);
+							}
+							break;
+						}
+					}
+					SchemaControl p_control = new SchemaControl(Conversions.ToInteger(p_row[0]), p_image);
+					p_control.Panel.Left = 2;
+					p_control.Panel.Top = checked(2 + ControlList.Count * (THUMB_PICTUREBOX_H + 8));
+					pnl_p1_thumbnail.Controls.Add(p_control.Panel);
+					ControlList.Add(p_control);
+				}
+			}
+			if (ControlList.Count > 0)
+			{
+				CurrentPanelIndex = Math.Max(0, Math.Min(p_index, ControlList.Count - 1));
+				CurrentPanel = ControlList[CurrentPanelIndex];
+			}
+			else
+			{
+				CurrentPanelIndex = -1;
+				CurrentPanel = null;
+			}
+		}
+
+		// The add button works while the user images can still be added.
+		private bool Check_User_Image_Count()
+		{
+			Get_User_Image_Count();
+			return true;
+		}
+
+		/// <summary>
+		/// The pressed drawing-mode button shows as the current one; the others as normal.
+		/// </summary>
+		private void POST_Thumb_ToEdit(ref Button p_button)
+		{
+			if (CurrentThumbControl != null)
+			{
+				CurrentThumbControl.BackColor = SystemColors.Control;
+			}
+			CurrentThumbControl = p_button;
+			CurrentThumbControl.BackColor = SystemColors.Highlight;
+		}
+
+		// The pen width: the chosen panel stands out, its Tag (or name) gives the width.
+		private int __LineWidth = 3;
+
+		private void Add_pnl_linewidth_Click(ref Panel p_panel)
+		{
+			foreach (Panel p_other in new Panel[] { pnl_linewidth3, pnl_linewidth7, pnl_linewidth12, pnl_linewidth20 })
+			{
+				p_other.BorderStyle = BorderStyle.None;
+			}
+			p_panel.BorderStyle = BorderStyle.FixedSingle;
+			string p_width = p_panel.Tag != null ? Conversions.ToString(p_panel.Tag) : p_panel.Name.Replace("pnl_linewidth", "");
+			if (Information.IsNumeric(p_width))
+			{
+				__LineWidth = Conversions.ToInteger(p_width);
+			}
+		}
+
+		private void Set_Annotation_Color(Color p_color)
+		{
+			__AnnotationColor = p_color;
+			if (__pbx_annotation_color != null)
+			{
+				__pbx_annotation_color.BackColor = p_color;
+			}
+		}
+
+		// The arrow head: the chosen picture stands out.
+		private PictureBox __ArrowAngle;
+
+		private void Select_ArrowAngle(PictureBox p_picture)
+		{
+			if (__ArrowAngle != null)
+			{
+				__ArrowAngle.BorderStyle = BorderStyle.None;
+			}
+			__ArrowAngle = p_picture;
+			__ArrowAngle.BorderStyle = BorderStyle.FixedSingle;
+		}
+
+		private int Get_ArrowButton_Width()
+		{
+			return ARROWBTN_W;
+		}
+
+		/// <summary>
+		/// The drawn schema as PNG bytes, at the schema size.
+		/// </summary>
+		private byte[] Get_Schema_ImageBytes()
+		{
+			using (Bitmap p_bitmap = new Bitmap(SCHEMA_IMAGE_WIDTH, SCHEMA_IMAGE_HEIGHT))
+			{
+				ImageKit1.DrawToBitmap(p_bitmap, new Rectangle(0, 0, SCHEMA_IMAGE_WIDTH, SCHEMA_IMAGE_HEIGHT));
+				using (System.IO.MemoryStream p_stream = new System.IO.MemoryStream())
+				{
+					p_bitmap.Save(p_stream, System.Drawing.Imaging.ImageFormat.Png);
+					return p_stream.ToArray();
+				}
+			}
+		}
 	}
 }

@@ -418,14 +418,14 @@ namespace EvviZo
             if (e.KeyChar != '\b')
             {
                 string text = textBox.Text.Substring(0, textBox.SelectionStart) + Conversions.ToString(e.KeyChar) + textBox.Text.Substring(checked(textBox.SelectionStart + textBox.SelectionLength));
-                int byteCount = Encoding.GetEncoding(kk.zcx()).GetByteCount(text);
+                int byteCount = Encoding.GetEncoding((string)kk.zcx()).GetByteCount(text);
                 if (byteCount > textBox.MaxLength)
                 {
                     e.Handled = true;
                     int num = checked(text.Length - 1);
                     for (int i = num; i >= 0; i = checked(i + -1))
                     {
-                        byteCount = Encoding.GetEncoding(kk.zcx()).GetByteCount(text.Substring(0, i));
+                        byteCount = Encoding.GetEncoding((string)kk.zcx()).GetByteCount(text.Substring(0, i));
                         if (byteCount <= textBox.MaxLength)
                         {
                             textBox.Text = text.Substring(0, i);

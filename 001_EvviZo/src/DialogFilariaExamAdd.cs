@@ -48,7 +48,7 @@ namespace EvviZo
             // designer assigned.
             InitializeComponent();
 
-            this.Text = g.title_fila_exam;
+            this.Text = My.Resources.Resources.title_fila_exam;
             this.pet_id = pet_id;
 
             m_fila_exam_date = fila_exam_date;
@@ -75,7 +75,7 @@ namespace EvviZo
 
             InitializeComponent();
 
-            this.Text = g.title_fila_exam_old;
+            this.Text = My.Resources.Resources.title_fila_exam_old;
             this.pet_id = pet_id;
 
             m_fila_exam_date = fk_dataset.fila_exam_date;
@@ -101,7 +101,7 @@ namespace EvviZo
 
             InitializeComponent();
 
-            this.Text = g.title_fila_exam_old;
+            this.Text = My.Resources.Resources.title_fila_exam_old;
             this.pet_id = pet_id;
 
             m_fila_exam_date = Conversions.ToString(fk_row["fila_exam_date"]);

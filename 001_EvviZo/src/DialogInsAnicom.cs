@@ -12,8 +12,7 @@ using System.Linq;
 using System.Text;
 using System.Reflection;
 using System.Threading;
-using w.ac;
-using a.ab.Forms;
+using DataSet_SpecIns = global::w.ac.DataSet_SpecIns;
 using g;
 
 namespace EvviZo
@@ -2160,7 +2159,7 @@ namespace EvviZo
 		/// </summary>
 		private void send_to_account()
 		{
-			MDIParentStart.childFormAccount.a(spec_ins);
+			global::a.ab.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(spec_ins);
 		}
 		/// <summary>
 		/// Returns -1 if the date is before date_from, 1 if it is after date_to, and 0 if it is

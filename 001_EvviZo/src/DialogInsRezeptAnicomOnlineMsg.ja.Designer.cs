@@ -1,3 +1,4 @@
+using CommonUtil = global::w.e;
 namespace EvviZo {
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class DialogInsRezeptAnicomOnlineMsg : System.Windows.Forms.Form {

@@ -12,6 +12,7 @@ namespace EvviZo {
         [System.Diagnostics.DebuggerNonUserCode()]
         protected override void Dispose(bool disposing) {
             DialogKensaAddEdit.DisposeHelper.DisposeForm(this, disposing);
+            base.Dispose(disposing);
         }
 
         private System.ComponentModel.IContainer components;
@@ -900,7 +901,6 @@ namespace EvviZo {
                         }
                     }
                 } finally {
-                    ((Form)d).Dispose(f);
                 }
             }
 

@@ -556,6 +556,9 @@ namespace EvviZo
 
 		private void __n5feceb66ffc86f38d952786c(object sender, EventArgs e)
 		{
+			StoreInput();
+			is_registered = true;
+			Close();
 		}
 
 		private void WQ(object sender, EventArgs e)
@@ -572,10 +575,108 @@ namespace EvviZo
 
 		private void esp(object sender, EventArgs e)
 		{
+			StoreInput();
+			is_edited = true;
+			Close();
 		}
 
 		private void Wv(object sender, EventArgs e)
 		{
+		}
+
+		private void w(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
+		{
+		}
+
+		/// <summary>
+		/// New blood-test record of the pet on the given day.
+		/// </summary>
+		internal DialogKensaAddEdit(string kensa_date, global::w.x pet)
+		{
+			Init(kensa_date, pet);
+			kensa_id = -1;
+		}
+
+		/// <summary>
+		/// Edit of the saved blood-test record kensa_id.
+		/// </summary>
+		internal DialogKensaAddEdit(string kensa_date, global::w.x pet, int kensa_id)
+		{
+			Init(kensa_date, pet);
+			this.kensa_id = kensa_id;
+		}
+
+		private void Init(string kensa_date, global::w.x pet)
+		{
+			dt_exam_format = new System.Data.DataTable();
+			dt_kensa_data = new System.Data.DataTable();
+			dt_user_setting = new System.Data.DataTable();
+			list_arrays = new List<System.Collections.ArrayList>();
+			list_newitems = new List<string[]>();
+			kensa_data_newitem = new List<string[]>();
+			kensa_datalist = new List<string>();
+			format_virtual_numbers = new List<string>();
+			format_real_numbers = new List<string>();
+			user_index_rows = new Dictionary<int, System.Data.DataRow>();
+			kensadata = new DataSet_Kensa();
+			is_registered = false;
+			is_edited = false;
+			this.kensa_date = kensa_date;
+			kensa_time = "";
+			kensa_age = "";
+			kensa_eval = "";
+			kensa_finding = "";
+			kensa_comment = "";
+			kensa_typical_category = "";
+			setting = pet;
+			InitializeComponent();
+			Load += DialogKensaAddEdit_Load;
+		}
+
+		private void DialogKensaAddEdit_Load(object sender, EventArgs e)
+		{
+			btn_add.Visible = kensa_id == -1;
+			btn_edit.Visible = kensa_id != -1;
+			LoadExamFormat();
+			if (kensa_id != -1)
+			{
+				LoadKensaData(kensa_id);
+				kensa_time = kensadata.kensa_time;
+				kensa_eval_id = kensadata.kensa_eval_id;
+				kensa_eval = kensadata.kensa_eval;
+				kensa_finding = kensadata.kensa_finding;
+				kensa_comment = kensadata.kensa_comment;
+				kensa_typical_category = kensadata.kensa_typical_category;
+			}
+			C1TextBox_kensa_time.Text = kensa_time;
+			tbx_comment.Text = kensa_comment;
+		}
+
+		/// <summary>
+		/// Copies the entries into the public fields and kensadata, which the karte writes from.
+		/// </summary>
+		private void StoreInput()
+		{
+			kensa_time = C1TextBox_kensa_time.Text;
+			kensa_comment = tbx_comment.Text;
+			kensa_eval = cbbx_eval.Text;
+			kensa_typical_category = cbbx_typical_category.Text;
+			kensadata.kensa_date = kensa_date;
+			kensadata.kensa_time = kensa_time;
+			kensadata.kensa_eval = kensa_eval;
+			kensadata.kensa_comment = kensa_comment;
+			kensadata.kensa_typical_category = kensa_typical_category;
+		}
+
+		/// <summary>
+		/// Set when the karte is to show the saved record once the dialog has closed.
+		/// </summary>
+		internal bool esj;
+
+		// The saved record the karte shows.
+		internal int esk
+		{
+			get { return kensa_id; }
 		}
 	}
 }

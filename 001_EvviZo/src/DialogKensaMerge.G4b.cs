@@ -268,5 +268,47 @@ namespace EvviZo
 		private void DialogKensaMerge_Shown(object sender, EventArgs e)
 		{
 		}
+
+		// Styles both grids, fills them and the format list, then starts accepting changes.
+		private void SetupDialog()
+		{
+			SetGridStyle(c1fg_kn_datetime);
+			SetGridStyle(c1fg_kn_merge);
+			LoadFormat();
+			RefreshMergeView();
+			loaded = true;
+		}
+
+		// The exam dates to merge, one row per record of dtKensaData.
+		private void LoadFormat()
+		{
+			FillGrid(c1fg_kn_datetime, dtKensaData);
+		}
+
+		// The merged result is shown from the master of the chosen format.
+		private void RefreshMergeView()
+		{
+			FillGrid(c1fg_kn_merge, dtKensaMaster);
+		}
+
+		// One grid row per table row below the header row; the header holds the column names.
+		private static void FillGrid(C1.Win.C1FlexGrid.C1FlexGrid grid, DataTable table)
+		{
+			if (table == null)
+			{
+				return;
+			}
+			grid.Cols.Count = table.Columns.Count;
+			grid.Rows.Count = table.Rows.Count + 1;
+			grid.Rows.Fixed = 1;
+			for (int c = 0; c < table.Columns.Count; c++)
+			{
+				grid[0, c] = table.Columns[c].ColumnName;
+				for (int r = 0; r < table.Rows.Count; r++)
+				{
+					grid[r + 1, c] = table.Rows[r][c];
+				}
+			}
+		}
 	}
 }

@@ -308,18 +308,57 @@ namespace EvviZo
 
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			StoreInput();
+			is_registered = true;
+			Close();
 		}
 
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			StoreInput();
+			is_edited = true;
+			Close();
 		}
 
 		private void btn_set_consult_date_Click(object sender, EventArgs e)
 		{
+			if (Information.IsDate(m_consult_date))
+			{
+				neko_exam_date = Conversions.ToDate(m_consult_date).ToString("yyyy/MM/dd");
+				lbl_catexam_date.Text = neko_exam_date;
+			}
 		}
 
 		private void DialogNekoExamAdd_Load(object sender, EventArgs e)
 		{
+			lbl_catexam_date.Text = neko_exam_date;
+			btn_add.Visible = edit_mode == MODE_ADD;
+			btn_edit.Visible = edit_mode == MODE_EDIT;
+			if (edit_mode == MODE_EDIT)
+			{
+				tbx_result_fiv.Text = xpinf.fiv;
+				tbx_result_felv.Text = xpinf.felv;
+				tbx_result_fip.Text = xpinf.fip;
+			}
+			btn_set_consult_date.Enabled = Information.IsDate(m_consult_date);
+		}
+
+		// The name the karte reads for pdb.
+		internal bool faf
+		{
+			get { return pdb; }
+		}
+
+		// Copies the results into the public fields and xpinf, which the karte writes from.
+		private void StoreInput()
+		{
+			result_FIV = tbx_result_fiv.Text;
+			result_FeLV = tbx_result_felv.Text;
+			result_FIP = tbx_result_fip.Text;
+			xpinf.neko_exam_date = neko_exam_date;
+			xpinf.fiv = result_FIV;
+			xpinf.felv = result_FeLV;
+			xpinf.fip = result_FIP;
 		}
 	}
 }

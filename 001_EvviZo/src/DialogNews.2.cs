@@ -4,6 +4,12 @@ namespace EvviZo
 {
 	public partial class DialogNews
 	{
+		// The news page to show (set by the main window before ShowDialog).
+		internal string NewsPath
+		{
+			set { news_html_filepath = value; }
+		}
+
 		// The news page, when one was named, is shown in the browser.
 		private void DialogNews_Load(object sender, EventArgs e)
 		{

@@ -9,6 +9,8 @@ using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using App.Settings;
 using g;
+using DisplayOptions = w.x;
+using MasterDataCache = w.ag;
 
 namespace EvviZo
 {

@@ -11,7 +11,7 @@ using System.Runtime.InteropServices;
 using System.Text.RegularExpressions;
 using System.Windows.Forms;
 using C1.Win.C1Sizer;
-using FormReceptionEpark;
+using VisitorDataSet = EvviZo.FormReceptionEpark.VisitorDataSet;
 using global::w;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;

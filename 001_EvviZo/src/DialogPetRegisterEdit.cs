@@ -118,26 +118,26 @@ namespace EvviZo
 		{
 			// The notice is stored in a shared static slot so CloseNotice can find it; Activate
 			// returns focus to this dialog after the notice is shown.
-			global::w.ac.a = new FormNotice(message);
-			global::w.ac.a.Show();
+			global::w.e.frm_notice = new FormNotice(message);
+			global::w.e.frm_notice.Show();
 			Activate();
 		}
 
 		private void ShowNotice(string message, Point location)
 		{
-			global::w.ac.a = new FormNotice(message, location);
-			global::w.ac.a.Show();
+			global::w.e.frm_notice = new FormNotice(message, location);
+			global::w.e.frm_notice.Show();
 			Activate();
 		}
 
 		private void CloseNotice()
 		{
 			// Close, Dispose and then null, so calling this a second time does nothing.
-			if (global::w.ac.a != null)
+			if (global::w.e.frm_notice != null)
 			{
-				global::w.ac.a.Close();
-				global::w.ac.a.Dispose();
-				global::w.ac.a = null;
+				global::w.e.frm_notice.Close();
+				global::w.e.frm_notice.Dispose();
+				global::w.e.frm_notice = null;
 			}
 		}
 
@@ -614,7 +614,7 @@ namespace EvviZo
 			}
 			if (!result)
 			{
-				global::w.e.BlinkLabel(labels);
+				global::w.e.ә.BlinkLabels(labels.ToArray());
 			}
 			return result;
 		}

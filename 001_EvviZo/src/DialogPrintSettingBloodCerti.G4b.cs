@@ -347,6 +347,8 @@ namespace EvviZo
 
 		private void btn_print_Click(object sender, EventArgs e)
 		{
+			SavePrintSetting(s_regKey);
+			DialogResult = DialogResult.OK;
 		}
 
 		private void btn_preview_Click(object sender, EventArgs e)
@@ -359,6 +361,7 @@ namespace EvviZo
 
 		private void cbx_job_title_CheckedChanged(object sender, EventArgs e)
 		{
+			SetAttendingItems(cbbx_attending, rbtn_attending.Checked);
 		}
 
 		private void Timer1_Tick(object sender, EventArgs e)
@@ -371,10 +374,56 @@ namespace EvviZo
 
 		private void DialogPrintSettingBloodCerti_Load(object sender, EventArgs e)
 		{
+			if (m_sTitle != null && m_sTitle.Length > 0 && m_sTitle[0].Length != 0)
+			{
+				Text = m_sTitle[0];
+			}
+			rbtn_director.Checked = true;
+			SetAttendingItems(cbbx_attending, false);
+			if (cbbx_attending.Items.Count > 0)
+			{
+				cbbx_attending.SelectedIndex = 0;
+			}
+			lbl_prt_name.Text = m_printerName;
+			lbl_paper_name.Text = m_paperName;
 		}
 
 		private void DialogPrintSettingBloodCerti_Shown(object sender, EventArgs e)
 		{
+			btn_print.Focus();
+		}
+
+		// The name the karte reads for m_printerName.
+		internal string gex
+		{
+			get { return m_printerName; }
+		}
+
+		/// <summary>
+		/// The dialog's strings, read by number from the hidden-string table. Like g.kk, the text is
+		/// not in the repository: every entry is an empty string.
+		/// </summary>
+		private static string getstring(int id)
+		{
+			return string.Empty;
+		}
+
+		// Director checked: the list offers the director first, then the veterinarians.
+		private void OnDirectorChecked(object sender, EventArgs e)
+		{
+			if (rbtn_director.Checked)
+			{
+				SetAttendingItems(cbbx_attending, false);
+			}
+		}
+
+		// Attending checked: the list offers the whole staff.
+		private void OnAttendingChecked(object sender, EventArgs e)
+		{
+			if (rbtn_attending.Checked)
+			{
+				SetAttendingItems(cbbx_attending, true);
+			}
 		}
 	}
 }

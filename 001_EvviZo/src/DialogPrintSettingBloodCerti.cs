@@ -736,7 +736,8 @@ namespace EvviZo
 		{
 			One = 0,
 			Histoty = 1,
-			Graph = 2
+			Graph = 2,
+			CSV = 3
 		}
 	}
 }

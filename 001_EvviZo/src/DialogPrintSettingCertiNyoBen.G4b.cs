@@ -303,5 +303,43 @@ namespace EvviZo
 		private void DialogPrintSettingCertiNyoBen_Shown(object sender, EventArgs e)
 		{
 		}
+
+		// The urine exam to print (nyo_ben_type 0).
+		internal int ExamnnokID
+		{
+			get { return id_index_nyo_ben; }
+		}
+
+		internal int ghc
+		{
+			get { return id_index_nyo_ben; }
+		}
+
+		// The stool exam to print (nyo_ben_type 1).
+		internal int ExamnbenID
+		{
+			get { return id_index_nyo_ben_yosi; }
+		}
+
+		internal int ghd
+		{
+			get { return id_index_nyo_ben_yosi; }
+		}
+
+		/// <summary>
+		/// The karte builds the certificate of the urine exam (type 0) or the stool exam (type 1)
+		/// from this dialog's settings.
+		/// </summary>
+		private void ShowPreview()
+		{
+			if (id_index_nyo_ben != -1)
+			{
+				global::a.ab.Forms.MDIParentStart.childFormConsultHistory.wq(this);
+			}
+			else
+			{
+				global::a.ab.Forms.MDIParentStart.childFormConsultHistory.a(this);
+			}
+		}
 	}
 }

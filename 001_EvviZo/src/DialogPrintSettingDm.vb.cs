@@ -12,7 +12,6 @@ using System.Windows.Forms;
 using EvviZo;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using global::a.ab.Forms;
 using global::g;
 using global::w;
 
@@ -246,7 +245,7 @@ namespace EvviZo {
 
             // If the type-specific key has no printer-name value, the path switches to a shared
             // fallback key built from REG_PATH alone, without the kk.aber() segment.
-            if (Interaction.IsNothing(Registry.GetValue(regpath, ac.REG_NAME_PRINTERNAME, ""))) {
+            if (Information.IsNothing(Registry.GetValue(regpath, ac.REG_NAME_PRINTERNAME, ""))) {
                 switch (_printType) {
                     // DM印刷
                     case PrintType.Dm:

@@ -814,7 +814,7 @@ namespace EvviZo
 
 		private float TextWidthTwips(string text, Font font)
 		{
-			return global::w.e.GetTextPixel(text, font) * 15f;
+			return (float)global::w.e.GetTextPixel(text, font) * 15f;
 		}
 
 		private FormPrintPreview m_frmpreview

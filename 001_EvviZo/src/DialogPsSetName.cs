@@ -1,7 +1,6 @@
 using System;
 using C1.Win.C1FlexGrid;
 using System.Windows.Forms;
-using EvviZo.Common;
 
 namespace EvviZo {
     public partial class DialogPsSetName {

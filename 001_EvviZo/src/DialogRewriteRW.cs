@@ -150,7 +150,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(true);
 						this.set_show_mode1(true);
-						this.set_pnl_nextdate_multi(false);
+						this.set_show_nextdate_multi(false);
 
 						break;
 					}
@@ -159,7 +159,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(true);
 						this.set_show_mode1(false);
-						this.set_pnl_nextdate_multi(false);
+						this.set_show_nextdate_multi(false);
 
 						break;
 					}
@@ -168,7 +168,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(false);
 						this.set_show_mode1(true);
-						this.set_pnl_nextdate_multi(false);
+						this.set_show_nextdate_multi(false);
 
 						break;
 					}
@@ -177,7 +177,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(false);
 						this.set_show_mode1(false);
-						this.set_pnl_nextdate_multi(false);
+						this.set_show_nextdate_multi(false);
 
 						break;
 					}
@@ -186,7 +186,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(false);
 						this.set_show_mode1(true);
-						this.set_pnl_nextdate_multi(true);
+						this.set_show_nextdate_multi(true);
 
 						break;
 					}
@@ -195,7 +195,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(false);
 						this.set_show_mode1(true);
-						this.set_pnl_nextdate_multi(false);
+						this.set_show_nextdate_multi(false);
 
 						break;
 					}
@@ -204,7 +204,7 @@ namespace EvviZo
 					{
 						this.set_show_pannel(false);
 						this.set_show_mode1(false);
-						this.set_pnl_nextdate_multi(true);
+						this.set_show_nextdate_multi(true);
 
 						break;
 					}

@@ -249,6 +249,17 @@ namespace EvviZo
 
 		private void Form_Load(object sender, EventArgs e)
 		{
+			lbl_disp_date.Text = m_DispDate;
+			Common_Control(tbx_target_date);
+			Common_Control(tbx_range_begin);
+			Common_Control(tbx_range_end);
+			tbx_target_date.Text = m_DispDate;
+			m_TargetDate = m_DispDate;
+			rbtn_target_date.Checked = true;
+			rbtn_type_all.Checked = true;
+			lbl_warn_range.Visible = false;
+			lbl_warn_target.Visible = false;
+			rbtn_CheckedChanged();
 		}
 
 		private void btn_calendar_begin_Click(object sender, EventArgs e)
@@ -257,6 +268,7 @@ namespace EvviZo
 
 		private void tbx_date_Leave(object sender, EventArgs e)
 		{
+			tbx_target_date_Leave(sender, e);
 		}
 
 		private void tbx_ControlMask_Enter(object sender, EventArgs e)
@@ -265,18 +277,31 @@ namespace EvviZo
 
 		private void rbtn_range_CheckedChanged(object sender, EventArgs e)
 		{
+			rbtn_CheckedChanged();
 		}
 
 		private void rbtn_target_date_CheckedChanged(object sender, EventArgs e)
 		{
+			rbtn_CheckedChanged();
 		}
 
 		private void rbtn_all_CheckedChanged(object sender, EventArgs e)
 		{
+			rbtn_CheckedChanged();
 		}
 
 		private void btn_calendar_end_Click(object sender, EventArgs e)
 		{
+		}
+
+		// Only the date boxes of the chosen period take input.
+		private void rbtn_CheckedChanged()
+		{
+			tbx_target_date.Enabled = rbtn_target_date.Checked;
+			tbx_range_begin.Enabled = rbtn_range.Checked;
+			tbx_range_end.Enabled = rbtn_range.Checked;
+			btn_calendar_begin.Enabled = rbtn_range.Checked;
+			btn_calendar_end.Enabled = rbtn_range.Checked;
 		}
 	}
 }

@@ -68,7 +68,18 @@ namespace EvviZo
 
 		private void DialogSystemLicense_Load(object sender, EventArgs e)
 		{
-			lbl_status.Text = Peaks.Common64.License.CheckLicense(2).ToString();
+			switch (Peaks.Common64.License.CheckLicense(2))
+			{
+				case Peaks.Common64.License.ResultCode.OK_LICENSED:
+					lbl_status.Text = "ライセンス登録済み";
+					break;
+				case Peaks.Common64.License.ResultCode.WARNING_GRACE_PERIOD:
+					lbl_status.Text = "ライセンス猶予期間中";
+					break;
+				default:
+					lbl_status.Text = "ライセンスが登録されていません";
+					break;
+			}
 			lbl_terminate_date.Text = My.MyProject.Forms.MDIParentStart.TerminateDate;
 		}
 

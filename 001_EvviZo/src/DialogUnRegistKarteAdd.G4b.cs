@@ -149,10 +149,17 @@ namespace EvviZo
 
 		private void tbx_pet_name_TextChanged(object sender, EventArgs e)
 		{
+			lbl_warn_petnamesize.Visible = global::w.e.GetByteSizeFromString(tbx_pet_name.Text) > global::w.ac.MAX_PETNAME;
 		}
 
 		private void DialogUnRegistKarteAdd_Load(object sender, EventArgs e)
 		{
+		}
+
+		// The owner's family and first name together fit the customer name column.
+		private bool is_validated_custname()
+		{
+			return global::w.e.GetByteSizeFromString(tbx_custname_family.Text + tbx_custname_first.Text) <= global::w.ac.MAX_CUSTNAME;
 		}
 	}
 }

@@ -157,21 +157,21 @@ namespace EvviZo
 			//
 			// Label1
 			//
-			this.Label1.Location = new Point(12, 500);
+			this.Label1.Location = new Point(268, 12);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new Size(240, 20);
 			this.Controls.Add(this.Label1);
 			//
 			// Label7
 			//
-			this.Label7.Location = new Point(12, 528);
+			this.Label7.Location = new Point(268, 40);
 			this.Label7.Name = "Label7";
 			this.Label7.Size = new Size(240, 20);
 			this.Controls.Add(this.Label7);
 			//
 			// lbl_disp_update_contents
 			//
-			this.lbl_disp_update_contents.Location = new Point(12, 556);
+			this.lbl_disp_update_contents.Location = new Point(268, 68);
 			this.lbl_disp_update_contents.Name = "lbl_disp_update_contents";
 			this.lbl_disp_update_contents.Size = new Size(240, 20);
 			this.lbl_disp_update_contents.Cursor = Cursors.Hand;
@@ -181,42 +181,42 @@ namespace EvviZo
 			//
 			// Label9
 			//
-			this.Label9.Location = new Point(12, 584);
+			this.Label9.Location = new Point(268, 96);
 			this.Label9.Name = "Label9";
 			this.Label9.Size = new Size(240, 20);
 			this.Controls.Add(this.Label9);
 			//
 			// Label8
 			//
-			this.Label8.Location = new Point(12, 612);
+			this.Label8.Location = new Point(268, 124);
 			this.Label8.Name = "Label8";
 			this.Label8.Size = new Size(240, 20);
 			this.Controls.Add(this.Label8);
 			//
 			// pnl_btns
 			//
-			this.pnl_btns.Location = new Point(12, 640);
+			this.pnl_btns.Location = new Point(268, 152);
 			this.pnl_btns.Name = "pnl_btns";
 			this.pnl_btns.Size = new Size(200, 8);
 			this.Controls.Add(this.pnl_btns);
 			//
 			// GroupBox1
 			//
-			this.GroupBox1.Location = new Point(12, 656);
+			this.GroupBox1.Location = new Point(268, 168);
 			this.GroupBox1.Name = "GroupBox1";
 			this.GroupBox1.Size = new Size(200, 8);
 			this.Controls.Add(this.GroupBox1);
 			//
 			// pnl_changes
 			//
-			this.pnl_changes.Location = new Point(12, 672);
+			this.pnl_changes.Location = new Point(268, 184);
 			this.pnl_changes.Name = "pnl_changes";
 			this.pnl_changes.Size = new Size(200, 8);
 			this.Controls.Add(this.pnl_changes);
 			//
 			// pnl_msg_btn_info
 			//
-			this.pnl_msg_btn_info.Location = new Point(12, 688);
+			this.pnl_msg_btn_info.Location = new Point(268, 200);
 			this.pnl_msg_btn_info.Name = "pnl_msg_btn_info";
 			this.pnl_msg_btn_info.Size = new Size(200, 8);
 			this.Controls.Add(this.pnl_msg_btn_info);
@@ -225,7 +225,7 @@ namespace EvviZo
 			//
 			this.AutoScaleDimensions = new SizeF(6F, 12F);
 			this.AutoScaleMode = AutoScaleMode.Font;
-			this.ClientSize = new Size(264, 716);
+			this.ClientSize = new Size(520, 512);
 			this.FormBorderStyle = FormBorderStyle.FixedDialog;
 			this.MaximizeBox = false;
 			this.MinimizeBox = false;

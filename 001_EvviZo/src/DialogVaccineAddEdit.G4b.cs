@@ -927,6 +927,7 @@ namespace EvviZo
 
 		private void pkscal_DateChanged(object sender, EventArgs e)
 		{
+			lbl_vac_date.Text = pkscal.SelectedDay;
 		}
 
 		private void cbbx_vactype_SelectedIndexChanged(object sender, EventArgs e)
@@ -963,6 +964,12 @@ namespace EvviZo
 
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			if (!StoreInput())
+			{
+				return;
+			}
+			m_is_registered = true;
+			Close();
 		}
 
 		private void tbx_vacdate_next_Leave(object sender, EventArgs e)
@@ -975,58 +982,81 @@ namespace EvviZo
 
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			if (!StoreInput())
+			{
+				return;
+			}
+			is_edited = true;
+			Close();
 		}
 
 		private void lbl_jump_3week_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 0, 21);
 		}
 
 		private void lbl_jump_1month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 1, 0);
 		}
 
 		private void lbl_jump_3month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 3, 0);
 		}
 
 		private void lbl_jump_6month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 6, 0);
 		}
 
 		private void lbl_jump_1year_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 12, 0);
 		}
 
 		private void lbl_jump_3year_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 36, 0);
 		}
 
 		private void btn_set_consult_date_Click(object sender, EventArgs e)
 		{
+			if (Information.IsDate(m_consult_date))
+			{
+				lbl_vac_date.Text = Conversions.ToDate(m_consult_date).ToString("yyyy/MM/dd");
+				lbl_vacchk_date.Text = lbl_vac_date.Text;
+			}
 		}
 
 		private void lbl_jump_3year_vacchk_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vacchk_date, tbx_vacchk_date_next, 36, 0);
 		}
 
 		private void lbl_jump_1year_vacchk_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vacchk_date, tbx_vacchk_date_next, 12, 0);
 		}
 
 		private void lbl_jump_6month_vacchk_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vacchk_date, tbx_vacchk_date_next, 6, 0);
 		}
 
 		private void lbl_jump_3month_vacchk_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vacchk_date, tbx_vacchk_date_next, 3, 0);
 		}
 
 		private void lbl_jump_1month_vacchk_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vacchk_date, tbx_vacchk_date_next, 1, 0);
 		}
 
 		private void lbl_jump_3week_vacchk_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vacchk_date, tbx_vacchk_date_next, 0, 21);
 		}
 
 		private void tbx_vacchk_date_next_Leave(object sender, EventArgs e)
@@ -1039,6 +1069,7 @@ namespace EvviZo
 
 		private void pkscal_vacchk_DateChanged(object sender, EventArgs e)
 		{
+			lbl_vacchk_date.Text = pkscal_vacchk.SelectedDay;
 		}
 
 		private void cbbx_vacchk_score3_SelectedIndexChanged(object sender, EventArgs e)
@@ -1067,6 +1098,127 @@ namespace EvviZo
 
 		private void lbl_jump_2year_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(lbl_vac_date, tbx_vacdate_next, 24, 0);
+		}
+
+		/// <summary>
+		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
+		/// </summary>
+		internal bool jkq;
+
+		/// <summary>
+		/// New vaccination (or vaccination check) of the pet: the vaccine offered first, the day,
+		/// the vaccine kinds of the kind list, and which pages the dialog shows.
+		/// </summary>
+		internal DialogVaccineAddEdit(global::w.x pet, string vac_name, string consult_date, string[] vac_types, bool can_add, bool list_mode, DispMode mode)
+		{
+			Init(pet, mode);
+			_jTexts = vac_types;
+			this.vac_name = vac_name;
+			m_consult_date = consult_date;
+			m_param_flag = list_mode;
+			vac_date = Information.IsDate(consult_date) ? Conversions.ToDate(consult_date).ToString("yyyy/MM/dd") : DateAndTime.Today.ToString("yyyy/MM/dd");
+			btn_add.Enabled = can_add;
+		}
+
+		/// <summary>
+		/// Edit of a saved vaccination: row is its row as FormConsultHistory reads it; is_vac
+		/// tells a vaccination from a vaccination check.
+		/// </summary>
+		internal DialogVaccineAddEdit(global::w.x pet, System.Data.DataRow row, bool is_vac)
+		{
+			Init(pet, is_vac ? DispMode.Vac : DispMode.VacChk);
+			_jSelrow = row;
+			vac_id = Conversions.ToInteger(row[0]);
+			m_consult_date = "";
+		}
+
+		private void Init(global::w.x pet, DispMode mode)
+		{
+			m_is_registered = false;
+			is_edited = false;
+			vac_date = "";
+			vac_type_name = "";
+			vac_name = "";
+			vac_date_next = "";
+			vac_lotno1 = "";
+			vac_no1 = "";
+			vac_lotno2 = "";
+			vac_no2 = "";
+			_jTexts = new string[0];
+			InitializeComponent();
+			_jHelper = pet;
+			_iPetKey = pet.w;
+			_jDispMode = mode;
+			Load += DialogVaccineAddEdit_Load;
+		}
+
+		private void DialogVaccineAddEdit_Load(object sender, EventArgs e)
+		{
+			_jIsLoadForm = true;
+			cbbx_vactype.Items.Clear();
+			cbbx_vactype.Items.AddRange(_jTexts);
+			cbbx_vacname.Text = vac_name;
+			lbl_vac_date.Text = vac_date;
+			lbl_vacchk_date.Text = vac_date;
+			btn_add.Visible = _jSelrow == null;
+			btn_edit.Visible = _jSelrow != null;
+			btn_set_consult_date.Enabled = Information.IsDate(m_consult_date);
+			ApplySelectedTab();
+			_jIsLoadForm = false;
+		}
+
+		/// <summary>
+		/// Shows the page of the display mode: vaccination, vaccination check, or both.
+		/// </summary>
+		private void ApplySelectedTab()
+		{
+			C1DockingTabPage1.Enabled = _jDispMode != DispMode.VacChk;
+			C1DockingTabPage2.Enabled = _jDispMode != DispMode.Vac;
+			UpdateDialogState();
+		}
+
+		/// <summary>
+		/// The add and edit buttons work only with a valid day.
+		/// </summary>
+		private void UpdateDialogState()
+		{
+			bool ok = Information.IsDate(lbl_vac_date.Text) || Information.IsDate(lbl_vacchk_date.Text);
+			btn_add.Enabled = btn_add.Enabled && ok;
+			btn_edit.Enabled = ok;
+		}
+
+		/// <summary>
+		/// The next date is the day plus the given months and days.
+		/// </summary>
+		private void JumpNextDate(Label date, TextBox next, int months, int days)
+		{
+			if (!Information.IsDate(date.Text))
+			{
+				return;
+			}
+			next.Text = Conversions.ToDate(date.Text).AddMonths(months).AddDays(days).ToString("yyyy/MM/dd");
+		}
+
+		/// <summary>
+		/// Copies the entries into the public fields the karte writes from; false when the day or
+		/// the vaccine is missing.
+		/// </summary>
+		private bool StoreInput()
+		{
+			if (!Information.IsDate(lbl_vac_date.Text) || cbbx_vacname.Text.Trim().Length == 0)
+			{
+				return false;
+			}
+			vac_date = lbl_vac_date.Text;
+			vac_type_name = cbbx_vactype.Text;
+			vac_name = cbbx_vacname.Text.Trim();
+			vac_date_next = tbx_vacdate_next.Text.Trim();
+			vac_lotno1 = tbx_lotno1.Text;
+			vac_no1 = tbx_no1.Text;
+			vac_lotno2 = tbx_lotno2.Text;
+			vac_no2 = tbx_no2.Text;
+			return true;
 		}
 	}
 }

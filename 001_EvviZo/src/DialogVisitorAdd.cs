@@ -9,6 +9,8 @@ using System.Drawing;
 using System.IO;
 using System.Text;
 using System.Windows.Forms;
+using ConstData = w.ac;
+using MyProject = EvviZo.My.MyProject;
 
 namespace EvviZo
 {

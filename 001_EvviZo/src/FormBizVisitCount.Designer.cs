@@ -7,6 +7,7 @@ using System.Data;
 using System.Diagnostics;
 using System.Drawing;
 using System.Windows.Forms;
+using TSD_DB = w.ac;
 
 namespace EvviZo
 {
@@ -623,7 +624,7 @@ namespace EvviZo
         private void 新規登録ボタンToolStripMenuItem_Click(object sender, EventArgs e)
         {
             TSD_COMMON_FUNCTION.slback();
-            MDIParentStart.mode = MDIParentStart.MODE_SALES;
+            global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
             raiseFormHidingEvent(sender, e);
             dummy_button();
         }

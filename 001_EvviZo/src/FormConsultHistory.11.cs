@@ -67,9 +67,9 @@ namespace EvviZo
 						string text2 = today.ToString(ResourceStrings.ydn());
 						string text3 = Conversions.ToString(dataRow[ResourceStrings.ysq()]);
 						int category_id = Conversions.ToInteger(text3.Substring(0, 1));
-						string text4 = Conversions.ToString(CategoryData.Select(ResourceStrings.zef() + Conversions.ToString(category_id))[0][ResourceStrings.zei()]).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
+						string text4 = Conversions.ToString(CategoryData.Select(ResourceStrings.zef() + Conversions.ToString(category_id))[0][(string)ResourceStrings.zei()]).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
 						int category_id2 = Conversions.ToInteger(text3.Substring(1, 1));
-						string text5 = Conversions.ToString(CategoryData.Select(ResourceStrings.zef() + Conversions.ToString(category_id) + ResourceStrings.zeg() + Conversions.ToString(category_id2))[0][ResourceStrings.zeh()]).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
+						string text5 = Conversions.ToString(CategoryData.Select(ResourceStrings.zef() + Conversions.ToString(category_id) + ResourceStrings.zeg() + Conversions.ToString(category_id2))[0][(string)ResourceStrings.zeh()]).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
 						string text6 = Conversions.ToString(dataRow[ResourceStrings.yyz()]).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
 						decimal num3 = Conversions.ToDecimal(dataRow[ResourceStrings.yza()]);
 						string A_C_s = ResourceStrings.ylh();
@@ -141,8 +141,8 @@ namespace EvviZo
 						decimal num6 = Conversions.ToDecimal(dataRow[ResourceStrings.yzh()]);
 						decimal num7 = num6 * num4;
 						string text7 = text.Replace(ResourceStrings.ydw(), ResourceStrings.yry());
-						string s = (CurrentKarte.aao + ResourceStrings.xtr() + CurrentKarte.c + ResourceStrings.zfj() + consultId.ToString(ResourceStrings.zfk())).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
-						string text8 = ResourceStrings.zeb();
+						string s = (CurrentKarte.aao + ResourceStrings.xtr() + CurrentKarte.c + ResourceStrings.zfj() + consultId.ToString((string)ResourceStrings.zfk())).Replace(ResourceStrings.ydw(), ResourceStrings.yry());
+						string text8 = (string)ResourceStrings.zeb();
 						stringBuilder.Append(ResourceStrings.zej() + AppConfig.TBL_SPEC_DETAIL);
 						stringBuilder.Append(ResourceStrings.zek());
 						stringBuilder.Append(ResourceStrings.zel());
@@ -309,7 +309,7 @@ namespace EvviZo
 					stringBuilder.Append(ResourceStrings.ypo() + Conversions.ToString(list[6]) + ResourceStrings.ypo() + Conversions.ToString(list[7]) + ResourceStrings.ypo() + Conversions.ToString(list[8]) + ResourceStrings.ypo() + Conversions.ToString(list[9]) + ResourceStrings.ypo() + Conversions.ToString(list[10]) + ResourceStrings.ypo() + Conversions.ToString(list[11]));
 					stringBuilder.Append(ResourceStrings.zfi() + serial_no + ResourceStrings.ydw());
 					stringBuilder.Append(ResourceStrings.ypo() + (is_inject ? ResourceStrings.zaf() : ResourceStrings.ylh()) + Operators.ConcatenateObject(ResourceStrings.ypo(), is_inject ? ((object)m_interval) : ResourceStrings.absg()));
-					stringBuilder.Append(ResourceStrings.zfi() + DateAndTime.Now.ToString(ResourceStrings.zfl()) + ResourceStrings.ydw());
+					stringBuilder.Append(ResourceStrings.zfi() + DateAndTime.Now.ToString((string)ResourceStrings.zfl()) + ResourceStrings.ydw());
 					stringBuilder.Append(ResourceStrings.ypo() + Conversions.ToString(num));
 					stringBuilder.Append(ResourceStrings.ytg());
 					stringBuilder.Append(ResourceStrings.yyi());
@@ -351,7 +351,7 @@ namespace EvviZo
 				stringBuilder.Append(ResourceStrings.zfi() + nomi_date + ResourceStrings.ydw());
 				stringBuilder.Append(ResourceStrings.zfi() + nomi_name + ResourceStrings.ydw());
 				stringBuilder.Append(ResourceStrings.zfi() + nomi_date_next + ResourceStrings.ydw());
-				stringBuilder.Append(ResourceStrings.zfi() + DateAndTime.Now.ToString(ResourceStrings.zfl()) + ResourceStrings.ydw());
+				stringBuilder.Append(ResourceStrings.zfi() + DateAndTime.Now.ToString((string)ResourceStrings.zfl()) + ResourceStrings.ydw());
 				stringBuilder.Append(ResourceStrings.ypo() + Conversions.ToString(num));
 				stringBuilder.Append(ResourceStrings.ytg());
 				stringBuilder.Append(ResourceStrings.yyi());

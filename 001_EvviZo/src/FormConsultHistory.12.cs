@@ -53,7 +53,7 @@ namespace EvviZo
 			StringBuilder stringBuilder2 = stringBuilder;
 			string[] array2 = new string[9]
 			{
-				global::g.kk.zfi(),
+				(string)global::g.kk.zfi(),
 				array[0],
 				global::g.kk.abre(),
 				array[1],
@@ -70,7 +70,7 @@ namespace EvviZo
 			StringBuilder stringBuilder3 = stringBuilder;
 			array = new string[9]
 			{
-				global::g.kk.zfi(),
+				(string)global::g.kk.zfi(),
 				array[4],
 				global::g.kk.abre(),
 				array[5],
@@ -85,9 +85,9 @@ namespace EvviZo
 			stringBuilder3.Append(string.Concat(array));
 			stringBuilder.Append(global::g.kk.zfi() + tempkensaType + global::g.kk.ydw());
 			StringBuilder stringBuilder4 = stringBuilder;
-			arg = global::g.kk.zfi();
+			arg = (string)global::g.kk.zfi();
 			DateTime now = DateAndTime.Now;
-			stringBuilder4.Append(string.Concat(arg, now.ToString(global::g.kk.zfl()), global::g.kk.ydw()));
+			stringBuilder4.Append(string.Concat(arg, now.ToString((string)global::g.kk.zfl()), global::g.kk.ydw()));
 			stringBuilder.Append(global::g.kk.ytg());
 			stringBuilder.Append(global::g.kk.yyi());
 			return stringBuilder.ToString();
@@ -212,7 +212,7 @@ namespace EvviZo
 
 			string text9 = text8;
 			DateTime now = DateAndTime.Now;
-			string text10 = now.ToString(global::g.kk.zfl());
+			string text10 = now.ToString((string)global::g.kk.zfl());
 			StringBuilder stringBuilder = new StringBuilder();
 			stringBuilder.Append(global::g.kk.zej() + global::w.ac.TBL_NEKO_EXAM);
 			stringBuilder.Append(global::g.kk.amty());
@@ -277,7 +277,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(DataRow iROW, Thumbnail iDTL)
+		private void a(DataRow iROW, fd iDTL)
 		{
 			try
 			{
@@ -288,7 +288,7 @@ namespace EvviZo
 				}
 				else
 				{
-					Thumbnail fd = iDTL;
+					fd fd = iDTL;
 					string text;
 					if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(iROW[global::g.kk.aaqu()])))
 					{
@@ -340,7 +340,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(string iPath, Thumbnail iDtl)
+		private void a(string iPath, fd iDtl)
 		{
 			if (File.Exists(iPath))
 			{

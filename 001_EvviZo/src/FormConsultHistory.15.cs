@@ -645,7 +645,7 @@ namespace EvviZo
             else if (K(haqrdno))
             {
                 var sm_kensa = new DialogNekoExamAdd(mta.w, haqrdno);
-                sm_kensa.FormClosing += e;
+                sm_kensa.FormClosing += NekoExamAdd_FormClosing;
                 sm_kensa.ShowDialog(this);
                 if (sm_kensa.is_registered)
                 {

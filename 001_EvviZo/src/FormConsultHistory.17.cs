@@ -12,7 +12,8 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Runtime.CompilerServices;
 using EvviZo;
-using EvviZo.Forms;
+using modPublic = w.e;
+using modPath = w.ag;
 
 namespace EvviZo
 {
@@ -448,7 +449,7 @@ namespace EvviZo
 						// A memo is found by its sequence number in mzq; if no row matches,
 						// drs2[0] throws and the catch below shows the save error message.
 						DataRow[] drs2 = this.mzq.Select(modTacker.CLM_SEQ + "=" + Conversions.ToString(p.SequenceNo));
-						Image img = MDIParentStart.childFormConsultHistory.getImageDataFromByte(drs2[0]);
+						Image img = My.MyProject.Forms.MDIParentStart.childFormConsultHistory.getImageDataFromByte(drs2[0]);
 						img.Save(fileName, System.Drawing.Imaging.ImageFormat.Png);
                         modPublic.ShowNotice(System.IO.Path.GetFileName(fileName) + modTacker.CST_PUB_NAME_CONST.SAVE_MESSAGE);
                     }

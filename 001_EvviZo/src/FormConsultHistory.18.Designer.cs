@@ -11,7 +11,6 @@ using Microsoft.VisualBasic.CompilerServices;
 using C1.Win.C1Chart;
 using C1.Win.C1FlexGrid;
 using w;
-using a.ab.Forms;
 
 namespace EvviZo
 {
@@ -358,7 +357,7 @@ namespace EvviZo
             try
             {
                 //他ホストがロックか確認
-                if (e.IsLocking_AnotherUser(specID, MDIParentStart.m_mac_or_ip_addr))
+                if (e.IsLocking_AnotherUser(specID, My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr))
                 {
                     using (SqlDataAdapter da = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(specID), ac.Q))
                     {
@@ -414,7 +413,7 @@ namespace EvviZo
                         int row_id;
                         row_id = Conversions.ToInteger(dr[(string)g.kk.yhl()]);
 
-                        dbCommand.CommandText = (string)g.kk.yxz() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(row_id) + (string)g.kk.abod() + MDIParentStart.m_mac_or_ip_addr + (string)g.kk.aapp();
+                        dbCommand.CommandText = (string)g.kk.yxz() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(row_id) + (string)g.kk.abod() + My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr + (string)g.kk.aapp();
 
                         int count = Conversions.ToInteger(dbCommand.ExecuteScalar());
 
@@ -422,7 +421,7 @@ namespace EvviZo
                         {
                             deleteFlg = true;
 
-                            dbCommand.CommandText = (string)g.kk.aboc() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(row_id) + (string)g.kk.abod() + MDIParentStart.m_mac_or_ip_addr + (string)g.kk.aapp();
+                            dbCommand.CommandText = (string)g.kk.aboc() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(row_id) + (string)g.kk.abod() + My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr + (string)g.kk.aapp();
 
                             object dbResult = dbCommand.ExecuteScalar();
 

@@ -522,7 +522,7 @@ namespace EvviZo
             internal static void SetNekoExamDialog(object owner, DialogNekoExamAdd value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.e);
+                var handler = new FormClosingEventHandler(form.NekoExamAdd_FormClosing);
                 if (form.mtm is not null)
                 {
                     form.mtm.FormClosing -= handler;

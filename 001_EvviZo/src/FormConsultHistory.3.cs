@@ -142,12 +142,12 @@ namespace EvviZo
 
 		public static void BeginControlUpdate(Control control)
 		{
-			ќ.υ(control);
+			ќ.SuspendDrawing(control);
 		}
 
 		public static void EndControlUpdate(Control control)
 		{
-			ќ.bbkp(control);
+			ќ.ResumeDrawing(control);
 		}
 
 		private int GetHistoryId(string date, SqlCommand command)

@@ -133,32 +133,6 @@ namespace EvviZo
 			}
 		}
 
-		internal virtual global::System.Windows.Forms.Button wN
-		{
-			get
-			{
-				global::System.Windows.Forms.Button result;
-				result = this.mre;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				global::System.EventHandler eventHandler = new global::System.EventHandler(this.d6);
-				bool flag = this.mre != null;
-				if (flag)
-				{
-					this.mre.Click -= eventHandler;
-				}
-				this.mre = value;
-				flag = (this.mre != null);
-				if (flag)
-				{
-					this.mre.Click += eventHandler;
-				}
-			}
-		}
-
 		internal virtual global::System.Windows.Forms.RadioButton L
 		{
 			get
@@ -328,47 +302,6 @@ namespace EvviZo
 			set
 			{
 				this.mrq = value;
-			}
-		}
-
-		internal virtual global::System.Windows.Forms.TextBox e
-		{
-			get
-			{
-				global::System.Windows.Forms.TextBox result;
-				result = this.mrr;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				this.mrr = value;
-			}
-		}
-
-		internal virtual global::System.Windows.Forms.Button wA
-		{
-			get
-			{
-				global::System.Windows.Forms.Button result;
-				result = this.mrs;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				global::System.EventHandler eventHandler = new global::System.EventHandler(this.nbx);
-				bool flag = this.mrs != null;
-				if (flag)
-				{
-					this.mrs.Click -= eventHandler;
-				}
-				this.mrs = value;
-				flag = (this.mrs != null);
-				if (flag)
-				{
-					this.mrs.Click += eventHandler;
-				}
 			}
 		}
 
@@ -712,32 +645,6 @@ namespace EvviZo
 			set
 			{
 				this.msp = value;
-			}
-		}
-
-		internal virtual global::System.Windows.Forms.RadioButton U
-		{
-			get
-			{
-				global::System.Windows.Forms.RadioButton result;
-				result = this.msq;
-				return result;
-			}
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			set
-			{
-				global::System.EventHandler eventHandler = new global::System.EventHandler(this.nbw);
-				bool flag = this.msq != null;
-				if (flag)
-				{
-					this.msq.CheckedChanged -= eventHandler;
-				}
-				this.msq = value;
-				flag = (this.msq != null);
-				if (flag)
-				{
-					this.msq.CheckedChanged += eventHandler;
-				}
 			}
 		}
 

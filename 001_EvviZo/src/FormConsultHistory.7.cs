@@ -1,13 +1,11 @@
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using EvviZo.E;
-using EvviZo.N;
-using EvviZo.X;
 using System;
 using System.Data;
 using System.Data.SqlClient;
 using System.Text;
 using System.Windows.Forms;
+using Notice = w.e;
 
 namespace EvviZo
 {

@@ -3,7 +3,7 @@ namespace EvviZo
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
 		private FormHidingEventHandler mue;
-		private w.x mta;
+		internal w.x mta;
 		private string mxj;
 		private System.Data.DataTable mya;
 		private string mxl;
@@ -29,7 +29,7 @@ namespace EvviZo
 		private int naf;
 		private System.Data.DataTable mup;
 		private System.Data.DataTable mvk;
-		private System.Collections.Generic.List<string> myb;
+		private System.Collections.Generic.List<object> myb;
 		private bool[] mzp;
 		private System.Data.DataTable myl;
 		private C1.Win.C1SuperTooltip.C1SuperTooltip nah;
@@ -121,7 +121,8 @@ namespace EvviZo
 		private string myx;
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
-		private w.a Settings;
+		internal w.a Settings;
+		private System.Data.DataTable TemplateTable;
 		private System.Delegate myf;
 		private C1.Win.C1FlexGrid.C1FlexGrid mwz;
 		private object myj;

@@ -1,4 +1,5 @@
 using System;
+using System.Runtime.InteropServices;
 using System.Windows.Forms;
 
 namespace EvviZo
@@ -782,6 +783,123 @@ namespace EvviZo
 		private void yy(object sender, EventArgs e)
 		{
 		}
+
+		// Handlers of the dialogs and grids under the obfuscated names the wrappers and ќ use.
+
+		private void E(object sender, PaintEventArgs e)
+		{
+			OverlayPaint(sender, e);
+		}
+
+		private void W(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
+		{
+			Grid_BeforeMouseDown(sender, e);
+		}
+
+		private void h(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		{
+			GridRangeEvent(sender, e);
+		}
+
+		private void w9(object sender, MouseEventArgs e)
+		{
+		}
+
+		private void G(object sender, FormClosingEventArgs e)
+		{
+			DialogBenExamAddEdit_Closing(sender, e);
+		}
+
+		private void G(object sender, FormClosedEventArgs e)
+		{
+		}
+
+		private void H(object sender, FormClosingEventArgs e)
+		{
+			DialogBenExamAddEdit_Closing(sender, e);
+		}
+
+		private void Q(object sender, FormClosingEventArgs e)
+		{
+			FilariaAddEdit_FormClosing(sender, e);
+		}
+
+		private void s(object sender, FormClosingEventArgs e)
+		{
+			FilariaAddEdit_FormClosing(sender, e);
+		}
+
+		private void W(object sender, FormClosingEventArgs e)
+		{
+		}
+
+		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosingEventArgs e)
+		{
+			KyokenAddEdit_FormClosing(sender, e);
+		}
+
+		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosedEventArgs e)
+		{
+		}
+
+		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosingEventArgs e)
+		{
+			NomiAddEdit_FormClosing(sender, e);
+		}
+
+		private void y(object sender, FormClosingEventArgs e)
+		{
+			NomiAddEdit_FormClosing(sender, e);
+		}
+
+		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosedEventArgs e)
+		{
+			frm_selectday_va_FormClosed(sender, e);
+		}
+
+		private void a(object sender, FormClosedEventArgs e)
+		{
+			frm_item_va_FormClosed(sender, e);
+		}
+
+		private void b(object sender, FormClosingEventArgs e)
+		{
+		}
+
+		private void q(object sender, FormClosingEventArgs e)
+		{
+		}
+
+		private void r(object sender, FormClosingEventArgs e)
+		{
+			DialogConsultComment_FormClosing(sender, e);
+		}
+
+		private void z(object sender, FormClosingEventArgs e)
+		{
+			DialogConsultComment_FormClosing(sender, e);
+		}
+
+		private void h(object sender, FormClosedEventArgs e)
+		{
+		}
+
+		private void __n2c624232cdd221771294dfbb(object sender, FormClosingEventArgs e)
+		{
+			NyoExamAddEdit_FormClosing(sender, e);
+		}
+
+		private void wi(object sender, KeyPressEventArgs e)
+		{
+		}
+
+		private void wq(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
+		{
+		}
+
+		// WM_SETREDRAW (muf) stops and restarts the drawing of a control while it is refilled.
+		[DllImport("user32.dll")]
+		private static extern IntPtr SendMessage(HandleRef hWnd, int msg, IntPtr wParam, IntPtr lParam);
 
 		// Image.GetThumbnailImageAbort callbacks: thumbnails are never cancelled.
 		private bool wrj()

@@ -382,7 +382,6 @@ namespace EvviZo
 		private System.Windows.Forms.Label mra;
 		private System.Windows.Forms.Label mrb;
 		private System.Windows.Forms.Label mrc;
-		private System.Windows.Forms.Button mre;
 		private System.Windows.Forms.RadioButton mrf;
 		private System.Windows.Forms.RadioButton mrg;
 		private System.Windows.Forms.Panel mri;
@@ -393,8 +392,6 @@ namespace EvviZo
 		private System.Windows.Forms.Label mrn;
 		private System.Windows.Forms.Label mro;
 		private System.Windows.Forms.Label mrq;
-		private System.Windows.Forms.TextBox mrr;
-		private System.Windows.Forms.Button mrs;
 		private System.Windows.Forms.PictureBox mrt;
 		private System.Windows.Forms.PictureBox mrv;
 		private System.Windows.Forms.Panel mrw;
@@ -416,7 +413,6 @@ namespace EvviZo
 		private System.Windows.Forms.Label msn;
 		private System.Windows.Forms.Label mso;
 		private System.Windows.Forms.Label msp;
-		private System.Windows.Forms.RadioButton msq;
 		private Button _btnByoto;
 		private LabelEx LabelStTerm;
 		private LabelEx LabelEdTerm;
@@ -523,9 +519,13 @@ namespace EvviZo
 		private Label nySed3NameLabel;
 		private Button _Button1;
 		private System.Windows.Forms.GroupBox mrd;
+		private System.Windows.Forms.Button mre;
 		private System.Windows.Forms.GroupBox mrh;
 		private System.Windows.Forms.GroupBox mrp;
+		private System.Windows.Forms.TextBox mrr;
+		private System.Windows.Forms.Button mrs;
 		private System.Windows.Forms.PictureBox mru;
+		private System.Windows.Forms.RadioButton msq;
 
 		//NOTE: The following procedure is required by the Windows Form Designer
 		[DebuggerStepThrough()]
@@ -902,7 +902,6 @@ namespace EvviZo
 			c1 = new System.Windows.Forms.Label();
 			ct = new System.Windows.Forms.Label();
 			cM = new System.Windows.Forms.Label();
-			wN = new System.Windows.Forms.Button();
 			L = new System.Windows.Forms.RadioButton();
 			B = new System.Windows.Forms.RadioButton();
 			cZ = new System.Windows.Forms.Panel();
@@ -913,8 +912,6 @@ namespace EvviZo
 			cN = new System.Windows.Forms.Label();
 			cA = new System.Windows.Forms.Label();
 			cj = new System.Windows.Forms.Label();
-			e = new System.Windows.Forms.TextBox();
-			wA = new System.Windows.Forms.Button();
 			vho = new System.Windows.Forms.PictureBox();
 			M = new System.Windows.Forms.PictureBox();
 			cI = new System.Windows.Forms.Panel();
@@ -935,7 +932,6 @@ namespace EvviZo
 			c5 = new System.Windows.Forms.Label();
 			co = new System.Windows.Forms.Label();
 			cp = new System.Windows.Forms.Label();
-			U = new System.Windows.Forms.RadioButton();
 			lblStTerm = new LabelEx();
 			lblEdTerm = new LabelEx();
 			lbltodaysHistory = new LabelEx();
@@ -1120,9 +1116,13 @@ namespace EvviZo
 			label81 = new Label();
 			_Button1 = new Button();
 			mrd = new System.Windows.Forms.GroupBox();
+			mre = new System.Windows.Forms.Button();
 			mrh = new System.Windows.Forms.GroupBox();
 			mrp = new System.Windows.Forms.GroupBox();
+			mrr = new System.Windows.Forms.TextBox();
+			mrs = new System.Windows.Forms.Button();
 			mru = new System.Windows.Forms.PictureBox();
+			msq = new System.Windows.Forms.RadioButton();
 			mxh = new System.Windows.Forms.WebBrowser();
 			panel14.SuspendLayout();
 			panel13.SuspendLayout();
@@ -1457,28 +1457,24 @@ namespace EvviZo
 			kenTabPage7.Location = new Point(1, 24);
 			kenTabPage7.Name = "kenTabPage7";
 			kenTabPage7.Size = new Size(60, 40);
-			kenTabPage7.Text = "ken tab page 7";
 			// 
 			// kenTabPage8
 			// 
 			kenTabPage8.Location = new Point(1, 24);
 			kenTabPage8.Name = "kenTabPage8";
 			kenTabPage8.Size = new Size(60, 40);
-			kenTabPage8.Text = "ken tab page 8";
 			// 
 			// HistoryTabPage1
 			// 
 			lss.Location = new Point(1, 24);
 			lss.Name = "HistoryTabPage1";
 			lss.Size = new Size(60, 40);
-			lss.Text = "1";
 			// 
 			// HistoryTabPage2
 			// 
 			lvd.Location = new Point(1, 24);
 			lvd.Name = "HistoryTabPage2";
 			lvd.Size = new Size(60, 40);
-			lvd.Text = "2";
 			// 
 			// graphPanel
 			// 
@@ -1713,7 +1709,6 @@ namespace EvviZo
 			ekarteConsultDateNextButton.Location = new Point(104, 8);
 			ekarteConsultDateNextButton.Name = "ekarteConsultDateNextButton";
 			ekarteConsultDateNextButton.Size = new Size(90, 26);
-			ekarteConsultDateNextButton.Text = "ekarte consult date next";
 			ekarteConsultDateNextButton.UseVisualStyleBackColor = true;
 			// 
 			// ekarteConsultDatePrevButton
@@ -1721,7 +1716,6 @@ namespace EvviZo
 			ekarteConsultDatePrevButton.Location = new Point(200, 8);
 			ekarteConsultDatePrevButton.Name = "ekarteConsultDatePrevButton";
 			ekarteConsultDatePrevButton.Size = new Size(90, 26);
-			ekarteConsultDatePrevButton.Text = "ekarte consult date prev";
 			ekarteConsultDatePrevButton.UseVisualStyleBackColor = true;
 			// 
 			// ekarteConsultDateLabel
@@ -1827,7 +1821,7 @@ namespace EvviZo
 			ekarteAddConsultGroupBox.Location = new Point(114, 104);
 			ekarteAddConsultGroupBox.Name = "ekarteAddConsultGroupBox";
 			ekarteAddConsultGroupBox.Size = new Size(208, 42);
-			ekarteAddConsultGroupBox.Text = "ekarte add consult";
+			ekarteAddConsultGroupBox.Text = "add consult";
 			ekarteAddConsultGroupBox.TabStop = false;
 			// 
 			// ekarteAddConsultButton
@@ -1871,7 +1865,7 @@ namespace EvviZo
 			ekarteSpecAllRadio.Location = new Point(414, 152);
 			ekarteSpecAllRadio.Name = "ekarteSpecAllRadio";
 			ekarteSpecAllRadio.Size = new Size(110, 20);
-			ekarteSpecAllRadio.Text = "ekarte spec all";
+			ekarteSpecAllRadio.Text = "spec all";
 			ekarteSpecAllRadio.AutoSize = true;
 			// 
 			// ekarteSpecSelectDateRadio
@@ -1879,7 +1873,7 @@ namespace EvviZo
 			ekarteSpecSelectDateRadio.Location = new Point(8, 318);
 			ekarteSpecSelectDateRadio.Name = "ekarteSpecSelectDateRadio";
 			ekarteSpecSelectDateRadio.Size = new Size(110, 20);
-			ekarteSpecSelectDateRadio.Text = "ekarte spec select date";
+			ekarteSpecSelectDateRadio.Text = "spec select date";
 			ekarteSpecSelectDateRadio.AutoSize = true;
 			// 
 			// ekartePageLabel
@@ -1905,7 +1899,7 @@ namespace EvviZo
 			ekarteViewerButton.Location = new Point(442, 318);
 			ekarteViewerButton.Name = "ekarteViewerButton";
 			ekarteViewerButton.Size = new Size(90, 26);
-			ekarteViewerButton.Text = "ekarte viewer";
+			ekarteViewerButton.Text = "viewer";
 			ekarteViewerButton.UseVisualStyleBackColor = true;
 			// 
 			// ekarteConsultDateGrid
@@ -2050,7 +2044,7 @@ namespace EvviZo
 			ekarteImgDataMovieRadio.Location = new Point(8, 100);
 			ekarteImgDataMovieRadio.Name = "ekarteImgDataMovieRadio";
 			ekarteImgDataMovieRadio.Size = new Size(110, 20);
-			ekarteImgDataMovieRadio.Text = "ekarte img data movie";
+			ekarteImgDataMovieRadio.Text = "img data movie";
 			ekarteImgDataMovieRadio.AutoSize = true;
 			// 
 			// ekarteImgDataImgRadio
@@ -2058,7 +2052,7 @@ namespace EvviZo
 			ekarteImgDataImgRadio.Location = new Point(124, 100);
 			ekarteImgDataImgRadio.Name = "ekarteImgDataImgRadio";
 			ekarteImgDataImgRadio.Size = new Size(110, 20);
-			ekarteImgDataImgRadio.Text = "ekarte img data img";
+			ekarteImgDataImgRadio.Text = "img data img";
 			ekarteImgDataImgRadio.AutoSize = true;
 			// 
 			// ekarteImgDataPdfRadio
@@ -2066,7 +2060,7 @@ namespace EvviZo
 			ekarteImgDataPdfRadio.Location = new Point(240, 100);
 			ekarteImgDataPdfRadio.Name = "ekarteImgDataPdfRadio";
 			ekarteImgDataPdfRadio.Size = new Size(110, 20);
-			ekarteImgDataPdfRadio.Text = "ekarte img data pdf";
+			ekarteImgDataPdfRadio.Text = "img data pdf";
 			ekarteImgDataPdfRadio.AutoSize = true;
 			// 
 			// ekarteImgDataSchemaRadio
@@ -2074,7 +2068,7 @@ namespace EvviZo
 			ekarteImgDataSchemaRadio.Location = new Point(356, 100);
 			ekarteImgDataSchemaRadio.Name = "ekarteImgDataSchemaRadio";
 			ekarteImgDataSchemaRadio.Size = new Size(110, 20);
-			ekarteImgDataSchemaRadio.Text = "ekarte img data schema";
+			ekarteImgDataSchemaRadio.Text = "img data schema";
 			ekarteImgDataSchemaRadio.AutoSize = true;
 			// 
 			// ekarteImgDataAllRadio
@@ -2082,7 +2076,7 @@ namespace EvviZo
 			ekarteImgDataAllRadio.Location = new Point(8, 126);
 			ekarteImgDataAllRadio.Name = "ekarteImgDataAllRadio";
 			ekarteImgDataAllRadio.Size = new Size(110, 20);
-			ekarteImgDataAllRadio.Text = "ekarte img data all";
+			ekarteImgDataAllRadio.Text = "img data all";
 			ekarteImgDataAllRadio.AutoSize = true;
 			// 
 			// ekarteImgDataNextPageButton
@@ -2090,7 +2084,6 @@ namespace EvviZo
 			ekarteImgDataNextPageButton.Location = new Point(124, 126);
 			ekarteImgDataNextPageButton.Name = "ekarteImgDataNextPageButton";
 			ekarteImgDataNextPageButton.Size = new Size(90, 26);
-			ekarteImgDataNextPageButton.Text = "ekarte img data next";
 			ekarteImgDataNextPageButton.UseVisualStyleBackColor = true;
 			// 
 			// ekarteImgDataPrevPageButton
@@ -2098,7 +2091,6 @@ namespace EvviZo
 			ekarteImgDataPrevPageButton.Location = new Point(220, 126);
 			ekarteImgDataPrevPageButton.Name = "ekarteImgDataPrevPageButton";
 			ekarteImgDataPrevPageButton.Size = new Size(90, 26);
-			ekarteImgDataPrevPageButton.Text = "ekarte img data prev";
 			ekarteImgDataPrevPageButton.UseVisualStyleBackColor = true;
 			// 
 			// label25
@@ -2505,7 +2497,6 @@ namespace EvviZo
 			nyVal09CapLabel.Location = new Point(414, 40);
 			nyVal09CapLabel.Name = "nyVal09CapLabel";
 			nyVal09CapLabel.Size = new Size(100, 20);
-			nyVal09CapLabel.Text = "ny val 09";
 			// 
 			// nySed1NameLabel
 			// 
@@ -2572,7 +2563,6 @@ namespace EvviZo
 			nyVal02CapLabel.Location = new Point(8, 258);
 			nyVal02CapLabel.Name = "nyVal02CapLabel";
 			nyVal02CapLabel.Size = new Size(100, 20);
-			nyVal02CapLabel.Text = "ny val 02";
 			// 
 			// nyNotesLabel
 			// 
@@ -2591,42 +2581,36 @@ namespace EvviZo
 			nyVal01CapLabel.Location = new Point(326, 258);
 			nyVal01CapLabel.Name = "nyVal01CapLabel";
 			nyVal01CapLabel.Size = new Size(100, 20);
-			nyVal01CapLabel.Text = "ny val 01";
 			// 
 			// nyVal07CapLabel
 			// 
 			nyVal07CapLabel.Location = new Point(432, 258);
 			nyVal07CapLabel.Name = "nyVal07CapLabel";
 			nyVal07CapLabel.Size = new Size(100, 20);
-			nyVal07CapLabel.Text = "ny val 07";
 			// 
 			// nyVal04CapLabel
 			// 
 			nyVal04CapLabel.Location = new Point(8, 284);
 			nyVal04CapLabel.Name = "nyVal04CapLabel";
 			nyVal04CapLabel.Size = new Size(100, 20);
-			nyVal04CapLabel.Text = "ny val 04";
 			// 
 			// nyVal05CapLabel
 			// 
 			nyVal05CapLabel.Location = new Point(114, 284);
 			nyVal05CapLabel.Name = "nyVal05CapLabel";
 			nyVal05CapLabel.Size = new Size(100, 20);
-			nyVal05CapLabel.Text = "ny val 05";
 			// 
 			// nyVal06CapLabel
 			// 
 			nyVal06CapLabel.Location = new Point(220, 284);
 			nyVal06CapLabel.Name = "nyVal06CapLabel";
 			nyVal06CapLabel.Size = new Size(100, 20);
-			nyVal06CapLabel.Text = "ny val 06";
 			// 
 			// nyVal08CapLabel
 			// 
 			nyVal08CapLabel.Location = new Point(326, 284);
 			nyVal08CapLabel.Name = "nyVal08CapLabel";
 			nyVal08CapLabel.Size = new Size(100, 20);
-			nyVal08CapLabel.Text = "ny val 08";
 			// 
 			// nySed5NameLabel
 			// 
@@ -2711,7 +2695,6 @@ namespace EvviZo
 			lsh.Location = new Point(538, 2696);
 			lsh.Name = "HistoryGroupBox1";
 			lsh.Size = new Size(60, 40);
-			lsh.Text = "1";
 			lsh.TabStop = false;
 			// 
 			// HistoryLabel6
@@ -2815,7 +2798,6 @@ namespace EvviZo
 			lsz.Location = new Point(114, 2908);
 			lsz.Name = "HistoryButton1";
 			lsz.Size = new Size(90, 26);
-			lsz.Text = "1";
 			lsz.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel19
@@ -2883,7 +2865,6 @@ namespace EvviZo
 			ltq.Location = new Point(8, 2954);
 			ltq.Name = "HistoryButton2";
 			ltq.Size = new Size(90, 26);
-			ltq.Text = "2";
 			ltq.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton3
@@ -2891,7 +2872,6 @@ namespace EvviZo
 			ltr.Location = new Point(104, 2954);
 			ltr.Name = "HistoryButton3";
 			ltr.Size = new Size(90, 26);
-			ltr.Text = "3";
 			ltr.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton4
@@ -2899,7 +2879,6 @@ namespace EvviZo
 			lts.Location = new Point(200, 2954);
 			lts.Name = "HistoryButton4";
 			lts.Size = new Size(90, 26);
-			lts.Text = "4";
 			lts.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton5
@@ -2907,7 +2886,6 @@ namespace EvviZo
 			ltt.Location = new Point(296, 2954);
 			ltt.Name = "HistoryButton5";
 			ltt.Size = new Size(90, 26);
-			ltt.Text = "5";
 			ltt.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel25
@@ -2927,7 +2905,6 @@ namespace EvviZo
 			ltw.Location = new Point(564, 2954);
 			ltw.Name = "HistoryGroupBox2";
 			ltw.Size = new Size(60, 40);
-			ltw.Text = "2";
 			ltw.TabStop = false;
 			// 
 			// HistoryDropDownButton1
@@ -2943,7 +2920,6 @@ namespace EvviZo
 			lty.Location = new Point(726, 2954);
 			lty.Name = "HistoryButton6";
 			lty.Size = new Size(90, 26);
-			lty.Text = "6";
 			lty.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton7
@@ -2951,7 +2927,6 @@ namespace EvviZo
 			ltz.Location = new Point(822, 2954);
 			ltz.Name = "HistoryButton7";
 			ltz.Size = new Size(90, 26);
-			ltz.Text = "7";
 			ltz.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton8
@@ -2959,7 +2934,6 @@ namespace EvviZo
 			lua.Location = new Point(918, 2954);
 			lua.Name = "HistoryButton8";
 			lua.Size = new Size(90, 26);
-			lua.Text = "8";
 			lua.UseVisualStyleBackColor = true;
 			// 
 			// HistoryGroupBox3
@@ -2967,7 +2941,6 @@ namespace EvviZo
 			lub.Location = new Point(1014, 2954);
 			lub.Name = "HistoryGroupBox3";
 			lub.Size = new Size(60, 40);
-			lub.Text = "3";
 			lub.TabStop = false;
 			// 
 			// HistoryPanelEx1
@@ -3043,7 +3016,6 @@ namespace EvviZo
 			lue.Location = new Point(666, 3000);
 			lue.Name = "HistoryButton9";
 			lue.Size = new Size(90, 26);
-			lue.Text = "9";
 			lue.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel27
@@ -3057,7 +3029,6 @@ namespace EvviZo
 			lug.Location = new Point(868, 3000);
 			lug.Name = "HistoryButton10";
 			lug.Size = new Size(90, 26);
-			lug.Text = "10";
 			lug.UseVisualStyleBackColor = true;
 			// 
 			// HistoryDropDownButton2
@@ -3085,7 +3056,6 @@ namespace EvviZo
 			luk.Location = new Point(480, 3088);
 			luk.Name = "HistoryButton11";
 			luk.Size = new Size(90, 26);
-			luk.Text = "11";
 			luk.UseVisualStyleBackColor = true;
 			// 
 			// HistoryPanel5
@@ -3099,7 +3069,6 @@ namespace EvviZo
 			lum.Location = new Point(642, 3088);
 			lum.Name = "HistoryGroupBox4";
 			lum.Size = new Size(60, 40);
-			lum.Text = "4";
 			lum.TabStop = false;
 			// 
 			// HistoryCheckBox1
@@ -3107,7 +3076,6 @@ namespace EvviZo
 			lun.Location = new Point(708, 3088);
 			lun.Name = "HistoryCheckBox1";
 			lun.Size = new Size(110, 20);
-			lun.Text = "1";
 			lun.AutoSize = true;
 			// 
 			// HistoryCheckBox2
@@ -3115,7 +3083,6 @@ namespace EvviZo
 			luo.Location = new Point(824, 3088);
 			luo.Name = "HistoryCheckBox2";
 			luo.Size = new Size(110, 20);
-			luo.Text = "2";
 			luo.AutoSize = true;
 			// 
 			// HistoryCheckBox3
@@ -3123,7 +3090,6 @@ namespace EvviZo
 			lup.Location = new Point(940, 3088);
 			lup.Name = "HistoryCheckBox3";
 			lup.Size = new Size(110, 20);
-			lup.Text = "3";
 			lup.AutoSize = true;
 			// 
 			// HistoryLabel28
@@ -3143,7 +3109,6 @@ namespace EvviZo
 			lus.Location = new Point(114, 3254);
 			lus.Name = "HistoryGroupBox5";
 			lus.Size = new Size(60, 40);
-			lus.Text = "5";
 			lus.TabStop = false;
 			// 
 			// HistoryRadioButton1
@@ -3151,7 +3116,6 @@ namespace EvviZo
 			lut.Location = new Point(180, 3254);
 			lut.Name = "HistoryRadioButton1";
 			lut.Size = new Size(110, 20);
-			lut.Text = "1";
 			lut.AutoSize = true;
 			// 
 			// HistoryRadioButton2
@@ -3159,7 +3123,6 @@ namespace EvviZo
 			luu.Location = new Point(296, 3254);
 			luu.Name = "HistoryRadioButton2";
 			luu.Size = new Size(110, 20);
-			luu.Text = "2";
 			luu.AutoSize = true;
 			// 
 			// HistoryRadioButton3
@@ -3167,7 +3130,6 @@ namespace EvviZo
 			luv.Location = new Point(412, 3254);
 			luv.Name = "HistoryRadioButton3";
 			luv.Size = new Size(110, 20);
-			luv.Text = "3";
 			luv.AutoSize = true;
 			// 
 			// HistoryRadioButton4
@@ -3175,7 +3137,6 @@ namespace EvviZo
 			luw.Location = new Point(528, 3254);
 			luw.Name = "HistoryRadioButton4";
 			luw.Size = new Size(110, 20);
-			luw.Text = "4";
 			luw.AutoSize = true;
 			// 
 			// HistoryRadioButton5
@@ -3183,7 +3144,6 @@ namespace EvviZo
 			lux.Location = new Point(644, 3254);
 			lux.Name = "HistoryRadioButton5";
 			lux.Size = new Size(110, 20);
-			lux.Text = "5";
 			lux.AutoSize = true;
 			// 
 			// HistoryRadioButton6
@@ -3191,7 +3151,6 @@ namespace EvviZo
 			luy.Location = new Point(760, 3254);
 			luy.Name = "HistoryRadioButton6";
 			luy.Size = new Size(110, 20);
-			luy.Text = "6";
 			luy.AutoSize = true;
 			// 
 			// HistoryPanel6
@@ -3211,7 +3170,6 @@ namespace EvviZo
 			lvb.Location = new Point(1048, 3254);
 			lvb.Name = "HistoryButton12";
 			lvb.Size = new Size(90, 26);
-			lvb.Text = "12";
 			lvb.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel31
@@ -3225,7 +3183,6 @@ namespace EvviZo
 			lve.Location = new Point(8, 3300);
 			lve.Name = "HistoryGroupBox6";
 			lve.Size = new Size(60, 40);
-			lve.Text = "6";
 			lve.TabStop = false;
 			// 
 			// HistoryTextBox4
@@ -3698,7 +3655,6 @@ namespace EvviZo
 			_RB_BtsFlg1.Location = new Point(8, 8);
 			_RB_BtsFlg1.Name = "RB_BtsFlg1";
 			_RB_BtsFlg1.Size = new Size(110, 20);
-			_RB_BtsFlg1.Text = "bts flg 1";
 			_RB_BtsFlg1.AutoSize = true;
 			// 
 			// RB_BtsFlg2
@@ -3706,7 +3662,6 @@ namespace EvviZo
 			_RB_BtsFlg2.Location = new Point(124, 8);
 			_RB_BtsFlg2.Name = "RB_BtsFlg2";
 			_RB_BtsFlg2.Size = new Size(110, 20);
-			_RB_BtsFlg2.Text = "bts flg 2";
 			_RB_BtsFlg2.AutoSize = true;
 			// 
 			// RB_BtsFlg3
@@ -3714,7 +3669,6 @@ namespace EvviZo
 			_RB_BtsFlg3.Location = new Point(240, 8);
 			_RB_BtsFlg3.Name = "RB_BtsFlg3";
 			_RB_BtsFlg3.Size = new Size(110, 20);
-			_RB_BtsFlg3.Text = "bts flg 3";
 			_RB_BtsFlg3.AutoSize = true;
 			// 
 			// Label53
@@ -3795,236 +3749,209 @@ namespace EvviZo
 			mrc.Name = "cM";
 			mrc.Size = new Size(100, 20);
 			// 
-			// wN
-			// 
-			mre.Location = new Point(1068, 3686);
-			mre.Name = "wN";
-			mre.Size = new Size(90, 26);
-			mre.UseVisualStyleBackColor = true;
-			// 
 			// L
 			// 
-			mrf.Location = new Point(8, 3718);
+			mrf.Location = new Point(1068, 3686);
 			mrf.Name = "L";
 			mrf.Size = new Size(110, 20);
 			mrf.AutoSize = true;
 			// 
 			// B
 			// 
-			mrg.Location = new Point(124, 3718);
+			mrg.Location = new Point(8, 3712);
 			mrg.Name = "B";
 			mrg.Size = new Size(110, 20);
 			mrg.AutoSize = true;
 			// 
 			// cZ
 			// 
-			mri.Location = new Point(240, 3718);
+			mri.Location = new Point(124, 3712);
 			mri.Name = "cZ";
 			mri.Size = new Size(60, 40);
 			// 
 			// cE
 			// 
-			mrj.Location = new Point(306, 3718);
+			mrj.Location = new Point(190, 3712);
 			mrj.Name = "cE";
 			mrj.Size = new Size(100, 20);
 			// 
 			// cS
 			// 
-			mrk.Location = new Point(412, 3718);
+			mrk.Location = new Point(296, 3712);
 			mrk.Name = "cS";
 			mrk.Size = new Size(100, 20);
 			// 
 			// c2
 			// 
-			mrl.Location = new Point(518, 3718);
+			mrl.Location = new Point(402, 3712);
 			mrl.Name = "c2";
 			mrl.Size = new Size(100, 20);
 			// 
 			// cX
 			// 
-			mrm.Location = new Point(624, 3718);
+			mrm.Location = new Point(508, 3712);
 			mrm.Name = "cX";
 			mrm.Size = new Size(100, 20);
 			// 
 			// cN
 			// 
-			mrn.Location = new Point(730, 3718);
+			mrn.Location = new Point(614, 3712);
 			mrn.Name = "cN";
 			mrn.Size = new Size(100, 20);
 			// 
 			// cA
 			// 
-			mro.Location = new Point(836, 3718);
+			mro.Location = new Point(720, 3712);
 			mro.Name = "cA";
 			mro.Size = new Size(100, 20);
 			// 
 			// cj
 			// 
-			mrq.Location = new Point(942, 3718);
+			mrq.Location = new Point(826, 3712);
 			mrq.Name = "cj";
 			mrq.Size = new Size(100, 20);
 			// 
-			// e
-			// 
-			mrr.Location = new Point(1048, 3718);
-			mrr.Name = "e";
-			mrr.Size = new Size(100, 22);
-			// 
-			// wA
-			// 
-			mrs.Location = new Point(1154, 3718);
-			mrs.Name = "wA";
-			mrs.Size = new Size(90, 26);
-			mrs.UseVisualStyleBackColor = true;
-			// 
 			// vho
 			// 
-			mrt.Location = new Point(8, 3764);
+			mrt.Location = new Point(932, 3712);
 			mrt.Name = "vho";
 			mrt.Size = new Size(64, 64);
 			// 
 			// M
 			// 
-			mrv.Location = new Point(78, 3764);
+			mrv.Location = new Point(1002, 3712);
 			mrv.Name = "M";
 			mrv.Size = new Size(64, 64);
 			// 
 			// cI
 			// 
-			mrw.Location = new Point(148, 3764);
+			mrw.Location = new Point(1072, 3712);
 			mrw.Name = "cI";
 			mrw.Size = new Size(60, 40);
 			// 
 			// c0
 			// 
-			mry.Location = new Point(214, 3764);
+			mry.Location = new Point(1138, 3712);
 			mry.Name = "c0";
 			mry.Size = new Size(100, 20);
 			// 
 			// c3
 			// 
-			mrz.Location = new Point(320, 3764);
+			mrz.Location = new Point(8, 3782);
 			mrz.Name = "c3";
 			mrz.Size = new Size(100, 20);
 			// 
 			// cJ
 			// 
-			msa.Location = new Point(426, 3764);
+			msa.Location = new Point(114, 3782);
 			msa.Name = "cJ";
 			msa.Size = new Size(100, 20);
 			// 
 			// cV
 			// 
-			msb.Location = new Point(532, 3764);
+			msb.Location = new Point(220, 3782);
 			msb.Name = "cV";
 			msb.Size = new Size(100, 20);
 			// 
 			// cD
 			// 
-			msc.Location = new Point(638, 3764);
+			msc.Location = new Point(326, 3782);
 			msc.Name = "cD";
 			msc.Size = new Size(100, 20);
 			// 
 			// cR
 			// 
-			msd.Location = new Point(744, 3764);
+			msd.Location = new Point(432, 3782);
 			msd.Name = "cR";
 			msd.Size = new Size(100, 20);
 			// 
 			// cY
 			// 
-			mse.Location = new Point(850, 3764);
+			mse.Location = new Point(538, 3782);
 			mse.Name = "cY";
 			mse.Size = new Size(60, 40);
 			// 
 			// c6
 			// 
-			msf.Location = new Point(916, 3764);
+			msf.Location = new Point(604, 3782);
 			msf.Name = "c6";
 			msf.Size = new Size(100, 20);
 			// 
 			// cn
 			// 
-			msh.Location = new Point(1022, 3764);
+			msh.Location = new Point(710, 3782);
 			msh.Name = "cn";
 			msh.Size = new Size(60, 40);
 			// 
 			// cT
 			// 
-			msi.Location = new Point(1088, 3764);
+			msi.Location = new Point(776, 3782);
 			msi.Name = "cT";
 			msi.Size = new Size(100, 20);
 			// 
 			// cO
 			// 
-			msj.Location = new Point(8, 3834);
+			msj.Location = new Point(882, 3782);
 			msj.Name = "cO";
 			msj.Size = new Size(100, 20);
 			// 
 			// cL
 			// 
-			msk.Location = new Point(114, 3834);
+			msk.Location = new Point(988, 3782);
 			msk.Name = "cL";
 			msk.Size = new Size(100, 20);
 			// 
 			// cB
 			// 
-			msl.Location = new Point(220, 3834);
+			msl.Location = new Point(1094, 3782);
 			msl.Name = "cB";
 			msl.Size = new Size(100, 20);
 			// 
 			// cU
 			// 
-			msm.Location = new Point(326, 3834);
+			msm.Location = new Point(8, 3828);
 			msm.Name = "cU";
 			msm.Size = new Size(100, 20);
 			// 
 			// c5
 			// 
-			msn.Location = new Point(432, 3834);
+			msn.Location = new Point(114, 3828);
 			msn.Name = "c5";
 			msn.Size = new Size(100, 20);
 			// 
 			// co
 			// 
-			mso.Location = new Point(538, 3834);
+			mso.Location = new Point(220, 3828);
 			mso.Name = "co";
 			mso.Size = new Size(100, 20);
 			// 
 			// cp
 			// 
-			msp.Location = new Point(644, 3834);
+			msp.Location = new Point(326, 3828);
 			msp.Name = "cp";
 			msp.Size = new Size(100, 20);
 			// 
-			// U
-			// 
-			msq.Location = new Point(750, 3834);
-			msq.Name = "U";
-			msq.Size = new Size(110, 20);
-			msq.AutoSize = true;
-			// 
 			// LabelStTerm
 			// 
-			LabelStTerm.Location = new Point(866, 3834);
+			LabelStTerm.Location = new Point(432, 3828);
 			LabelStTerm.Name = "LabelStTerm";
 			LabelStTerm.Size = new Size(100, 20);
 			// 
 			// LabelEdTerm
 			// 
-			LabelEdTerm.Location = new Point(972, 3834);
+			LabelEdTerm.Location = new Point(538, 3828);
 			LabelEdTerm.Name = "LabelEdTerm";
 			LabelEdTerm.Size = new Size(100, 20);
 			// 
 			// LabeltodaysHistory
 			// 
-			LabeltodaysHistory.Location = new Point(1078, 3834);
+			LabeltodaysHistory.Location = new Point(644, 3828);
 			LabeltodaysHistory.Name = "LabeltodaysHistory";
 			LabeltodaysHistory.Size = new Size(100, 20);
 			// 
 			// LabelLastTime
 			// 
-			LabelLastTime.Location = new Point(8, 3860);
+			LabelLastTime.Location = new Point(750, 3828);
 			LabelLastTime.Name = "LabelLastTime";
 			LabelLastTime.Size = new Size(100, 20);
 			// 
@@ -4034,7 +3961,7 @@ namespace EvviZo
 			m_tab.Controls.Add(m_tabSoap);
 			m_tab.Controls.Add(m_tabRep);
 			m_tab.Controls.Add(m_tabReadListDay);
-			m_tab.Location = new Point(114, 3860);
+			m_tab.Location = new Point(8, 3854);
 			m_tab.Name = "tab";
 			m_tab.Size = new Size(694, 400);
 			// 
@@ -4103,7 +4030,6 @@ namespace EvviZo
 			m_tabRep.Location = new Point(1, 24);
 			m_tabRep.Name = "tabRep";
 			m_tabRep.Size = new Size(488, 176);
-			m_tabRep.Text = "rep";
 			// 
 			// PanelGrdRep
 			// 
@@ -4133,20 +4059,20 @@ namespace EvviZo
 			// 
 			// Panel1
 			// 
-			Panel1.Location = new Point(814, 3860);
+			Panel1.Location = new Point(708, 3854);
 			Panel1.Name = "Panel1";
 			Panel1.Size = new Size(60, 40);
 			// 
 			// Button1
 			// 
-			Button1.Location = new Point(880, 3860);
+			Button1.Location = new Point(774, 3854);
 			Button1.Name = "Button1";
 			Button1.Size = new Size(90, 26);
 			Button1.UseVisualStyleBackColor = true;
 			// 
 			// ButtonReloadByoto
 			// 
-			ButtonReloadByoto.Location = new Point(976, 3860);
+			ButtonReloadByoto.Location = new Point(870, 3854);
 			ButtonReloadByoto.Name = "ButtonReloadByoto";
 			ButtonReloadByoto.Size = new Size(90, 26);
 			ButtonReloadByoto.Text = "再表示";
@@ -4154,7 +4080,7 @@ namespace EvviZo
 			// 
 			// ButtonDetailByoto
 			// 
-			ButtonDetailByoto.Location = new Point(1072, 3860);
+			ButtonDetailByoto.Location = new Point(966, 3854);
 			ButtonDetailByoto.Name = "ButtonDetailByoto";
 			ButtonDetailByoto.Size = new Size(90, 26);
 			ButtonDetailByoto.Text = "詳細";
@@ -4162,7 +4088,7 @@ namespace EvviZo
 			// 
 			// ButtonDeleteByoto
 			// 
-			ButtonDeleteByoto.Location = new Point(1168, 3860);
+			ButtonDeleteByoto.Location = new Point(1062, 3854);
 			ButtonDeleteByoto.Name = "ButtonDeleteByoto";
 			ButtonDeleteByoto.Size = new Size(90, 26);
 			ButtonDeleteByoto.Text = "削除";
@@ -4170,7 +4096,7 @@ namespace EvviZo
 			// 
 			// ButtonKarteByoto
 			// 
-			ButtonKarteByoto.Location = new Point(8, 4266);
+			ButtonKarteByoto.Location = new Point(1158, 3854);
 			ButtonKarteByoto.Name = "ButtonKarteByoto";
 			ButtonKarteByoto.Size = new Size(90, 26);
 			ButtonKarteByoto.Text = "カルテ";
@@ -4178,7 +4104,7 @@ namespace EvviZo
 			// 
 			// ButtonReloadSoap
 			// 
-			ButtonReloadSoap.Location = new Point(104, 4266);
+			ButtonReloadSoap.Location = new Point(8, 4260);
 			ButtonReloadSoap.Name = "ButtonReloadSoap";
 			ButtonReloadSoap.Size = new Size(90, 26);
 			ButtonReloadSoap.Text = "再表示";
@@ -4186,7 +4112,7 @@ namespace EvviZo
 			// 
 			// ButtonDetailSoap
 			// 
-			ButtonDetailSoap.Location = new Point(200, 4266);
+			ButtonDetailSoap.Location = new Point(104, 4260);
 			ButtonDetailSoap.Name = "ButtonDetailSoap";
 			ButtonDetailSoap.Size = new Size(90, 26);
 			ButtonDetailSoap.Text = "詳細";
@@ -4194,7 +4120,7 @@ namespace EvviZo
 			// 
 			// ButtonDeleteSoap
 			// 
-			ButtonDeleteSoap.Location = new Point(296, 4266);
+			ButtonDeleteSoap.Location = new Point(200, 4260);
 			ButtonDeleteSoap.Name = "ButtonDeleteSoap";
 			ButtonDeleteSoap.Size = new Size(90, 26);
 			ButtonDeleteSoap.Text = "削除";
@@ -4202,7 +4128,7 @@ namespace EvviZo
 			// 
 			// ButtonKarteSoap
 			// 
-			ButtonKarteSoap.Location = new Point(392, 4266);
+			ButtonKarteSoap.Location = new Point(296, 4260);
 			ButtonKarteSoap.Name = "ButtonKarteSoap";
 			ButtonKarteSoap.Size = new Size(90, 26);
 			ButtonKarteSoap.Text = "カルテ";
@@ -4210,7 +4136,7 @@ namespace EvviZo
 			// 
 			// ButtonReloadRep
 			// 
-			ButtonReloadRep.Location = new Point(488, 4266);
+			ButtonReloadRep.Location = new Point(392, 4260);
 			ButtonReloadRep.Name = "ButtonReloadRep";
 			ButtonReloadRep.Size = new Size(90, 26);
 			ButtonReloadRep.Text = "再表示";
@@ -4218,7 +4144,7 @@ namespace EvviZo
 			// 
 			// ButtonDetailRep
 			// 
-			ButtonDetailRep.Location = new Point(584, 4266);
+			ButtonDetailRep.Location = new Point(488, 4260);
 			ButtonDetailRep.Name = "ButtonDetailRep";
 			ButtonDetailRep.Size = new Size(90, 26);
 			ButtonDetailRep.Text = "詳細";
@@ -4226,7 +4152,7 @@ namespace EvviZo
 			// 
 			// ButtonDeleteRep
 			// 
-			ButtonDeleteRep.Location = new Point(680, 4266);
+			ButtonDeleteRep.Location = new Point(584, 4260);
 			ButtonDeleteRep.Name = "ButtonDeleteRep";
 			ButtonDeleteRep.Size = new Size(90, 26);
 			ButtonDeleteRep.Text = "削除";
@@ -4234,26 +4160,26 @@ namespace EvviZo
 			// 
 			// LabelNonVisitByoto
 			// 
-			LabelNonVisitByoto.Location = new Point(776, 4266);
+			LabelNonVisitByoto.Location = new Point(680, 4260);
 			LabelNonVisitByoto.Name = "LabelNonVisitByoto";
 			LabelNonVisitByoto.Size = new Size(100, 20);
 			// 
 			// LabelNonVisitSoap
 			// 
-			LabelNonVisitSoap.Location = new Point(882, 4266);
+			LabelNonVisitSoap.Location = new Point(786, 4260);
 			LabelNonVisitSoap.Name = "LabelNonVisitSoap";
 			LabelNonVisitSoap.Size = new Size(100, 20);
 			// 
 			// LabelNonVisitRep
 			// 
-			LabelNonVisitRep.Location = new Point(988, 4266);
+			LabelNonVisitRep.Location = new Point(892, 4260);
 			LabelNonVisitRep.Name = "LabelNonVisitRep";
 			LabelNonVisitRep.Size = new Size(100, 20);
 			// 
 			// PanelGrdKI
 			// 
 			PanelGrdKI.Controls.Add(m_GrdKI);
-			PanelGrdKI.Location = new Point(8, 4298);
+			PanelGrdKI.Location = new Point(8, 4292);
 			PanelGrdKI.Name = "PanelGrdKI";
 			PanelGrdKI.Size = new Size(422, 176);
 			// 
@@ -4265,37 +4191,37 @@ namespace EvviZo
 			// 
 			// LabelNonVisitKI
 			// 
-			LabelNonVisitKI.Location = new Point(436, 4298);
+			LabelNonVisitKI.Location = new Point(436, 4292);
 			LabelNonVisitKI.Name = "LabelNonVisitKI";
 			LabelNonVisitKI.Size = new Size(100, 20);
 			// 
 			// LabelNonVisitReadListDay
 			// 
-			LabelNonVisitReadListDay.Location = new Point(542, 4298);
+			LabelNonVisitReadListDay.Location = new Point(542, 4292);
 			LabelNonVisitReadListDay.Name = "LabelNonVisitReadListDay";
 			LabelNonVisitReadListDay.Size = new Size(100, 20);
 			// 
 			// LabelNewestKISetDay
 			// 
-			LabelNewestKISetDay.Location = new Point(648, 4298);
+			LabelNewestKISetDay.Location = new Point(648, 4292);
 			LabelNewestKISetDay.Name = "LabelNewestKISetDay";
 			LabelNewestKISetDay.Size = new Size(100, 20);
 			// 
 			// LabelKloc
 			// 
-			LabelKloc.Location = new Point(754, 4298);
+			LabelKloc.Location = new Point(754, 4292);
 			LabelKloc.Name = "LabelKloc";
 			LabelKloc.Size = new Size(100, 20);
 			// 
 			// LabelKilo
 			// 
-			LabelKilo.Location = new Point(860, 4298);
+			LabelKilo.Location = new Point(860, 4292);
 			LabelKilo.Name = "LabelKilo";
 			LabelKilo.Size = new Size(100, 20);
 			// 
 			// ButtonAairy
 			// 
-			ButtonAairy.Location = new Point(966, 4298);
+			ButtonAairy.Location = new Point(966, 4292);
 			ButtonAairy.Name = "ButtonAairy";
 			ButtonAairy.Size = new Size(90, 26);
 			ButtonAairy.Text = "aairy";
@@ -4303,7 +4229,7 @@ namespace EvviZo
 			// 
 			// ButtonKirokuKakunin
 			// 
-			ButtonKirokuKakunin.Location = new Point(1062, 4298);
+			ButtonKirokuKakunin.Location = new Point(1062, 4292);
 			ButtonKirokuKakunin.Name = "ButtonKirokuKakunin";
 			ButtonKirokuKakunin.Size = new Size(90, 26);
 			ButtonKirokuKakunin.Text = "kiroku kakunin";
@@ -4311,7 +4237,7 @@ namespace EvviZo
 			// 
 			// ButtonKilo
 			// 
-			ButtonKilo.Location = new Point(1158, 4298);
+			ButtonKilo.Location = new Point(1158, 4292);
 			ButtonKilo.Name = "ButtonKilo";
 			ButtonKilo.Size = new Size(90, 26);
 			ButtonKilo.Text = "kilo";
@@ -4319,55 +4245,55 @@ namespace EvviZo
 			// 
 			// LabelKagenitaisaku
 			// 
-			LabelKagenitaisaku.Location = new Point(8, 4480);
+			LabelKagenitaisaku.Location = new Point(8, 4474);
 			LabelKagenitaisaku.Name = "LabelKagenitaisaku";
 			LabelKagenitaisaku.Size = new Size(100, 20);
 			// 
 			// LabelWeight
 			// 
-			LabelWeight.Location = new Point(114, 4480);
+			LabelWeight.Location = new Point(114, 4474);
 			LabelWeight.Name = "LabelWeight";
 			LabelWeight.Size = new Size(100, 20);
 			// 
 			// LabelLastWeight
 			// 
-			LabelLastWeight.Location = new Point(220, 4480);
+			LabelLastWeight.Location = new Point(220, 4474);
 			LabelLastWeight.Name = "LabelLastWeight";
 			LabelLastWeight.Size = new Size(100, 20);
 			// 
 			// LabelWeightTotalKG
 			// 
-			LabelWeightTotalKG.Location = new Point(326, 4480);
+			LabelWeightTotalKG.Location = new Point(326, 4474);
 			LabelWeightTotalKG.Name = "LabelWeightTotalKG";
 			LabelWeightTotalKG.Size = new Size(100, 20);
 			// 
 			// LabelWeightTotal
 			// 
-			LabelWeightTotal.Location = new Point(432, 4480);
+			LabelWeightTotal.Location = new Point(432, 4474);
 			LabelWeightTotal.Name = "LabelWeightTotal";
 			LabelWeightTotal.Size = new Size(100, 20);
 			// 
 			// LabelWeightTotalG
 			// 
-			_LabelWeightTotalG.Location = new Point(538, 4480);
+			_LabelWeightTotalG.Location = new Point(538, 4474);
 			_LabelWeightTotalG.Name = "LabelWeightTotalG";
 			_LabelWeightTotalG.Size = new Size(100, 20);
 			// 
 			// LabelLastWeightTotalKG
 			// 
-			LabelLastWeightTotalKG.Location = new Point(644, 4480);
+			LabelLastWeightTotalKG.Location = new Point(644, 4474);
 			LabelLastWeightTotalKG.Name = "LabelLastWeightTotalKG";
 			LabelLastWeightTotalKG.Size = new Size(100, 20);
 			// 
 			// LabelLastWeightTotal
 			// 
-			LabelLastWeightTotal.Location = new Point(750, 4480);
+			LabelLastWeightTotal.Location = new Point(750, 4474);
 			LabelLastWeightTotal.Name = "LabelLastWeightTotal";
 			LabelLastWeightTotal.Size = new Size(100, 20);
 			// 
 			// ButtonKagenitaisaku
 			// 
-			ButtonKagenitaisaku.Location = new Point(856, 4480);
+			ButtonKagenitaisaku.Location = new Point(856, 4474);
 			ButtonKagenitaisaku.Name = "ButtonKagenitaisaku";
 			ButtonKagenitaisaku.Size = new Size(90, 26);
 			ButtonKagenitaisaku.Text = "kagenitaisaku";
@@ -4375,7 +4301,7 @@ namespace EvviZo
 			// 
 			// ButtonWeightHistory
 			// 
-			ButtonWeightHistory.Location = new Point(952, 4480);
+			ButtonWeightHistory.Location = new Point(952, 4474);
 			ButtonWeightHistory.Name = "ButtonWeightHistory";
 			ButtonWeightHistory.Size = new Size(90, 26);
 			ButtonWeightHistory.Text = "weight history";
@@ -4383,7 +4309,7 @@ namespace EvviZo
 			// 
 			// ButtonEnlargement
 			// 
-			ButtonEnlargement.Location = new Point(1048, 4480);
+			ButtonEnlargement.Location = new Point(1048, 4474);
 			ButtonEnlargement.Name = "ButtonEnlargement";
 			ButtonEnlargement.Size = new Size(90, 26);
 			ButtonEnlargement.Text = "enlargement";
@@ -4391,99 +4317,99 @@ namespace EvviZo
 			// 
 			// ButtonLine1
 			// 
-			ButtonLine1.Location = new Point(1144, 4480);
+			ButtonLine1.Location = new Point(1144, 4474);
 			ButtonLine1.Name = "ButtonLine1";
 			ButtonLine1.Size = new Size(60, 40);
 			// 
 			// CheckBox1
 			// 
-			_CheckBox1.Location = new Point(8, 4526);
+			_CheckBox1.Location = new Point(8, 4520);
 			_CheckBox1.Name = "CheckBox1";
 			_CheckBox1.Size = new Size(110, 20);
 			_CheckBox1.AutoSize = true;
 			// 
 			// LabelDog
 			// 
-			LabelDog.Location = new Point(124, 4526);
+			LabelDog.Location = new Point(124, 4520);
 			LabelDog.Name = "LabelDog";
 			LabelDog.Size = new Size(100, 20);
 			// 
 			// LabelOricon
 			// 
-			LabelOricon.Location = new Point(230, 4526);
+			LabelOricon.Location = new Point(230, 4520);
 			LabelOricon.Name = "LabelOricon";
 			LabelOricon.Size = new Size(100, 20);
 			// 
 			// LabelCat
 			// 
-			LabelCat.Location = new Point(336, 4526);
+			LabelCat.Location = new Point(336, 4520);
 			LabelCat.Name = "LabelCat";
 			LabelCat.Size = new Size(100, 20);
 			// 
 			// LabeloriconG
 			// 
-			_LabeloriconG.Location = new Point(442, 4526);
+			_LabeloriconG.Location = new Point(442, 4520);
 			_LabeloriconG.Name = "LabeloriconG";
 			_LabeloriconG.Size = new Size(100, 20);
 			// 
 			// Label20
 			// 
-			_Label20.Location = new Point(548, 4526);
+			_Label20.Location = new Point(548, 4520);
 			_Label20.Name = "Label20";
 			_Label20.Size = new Size(100, 20);
 			// 
 			// Label25
 			// 
-			_Label25.Location = new Point(654, 4526);
+			_Label25.Location = new Point(654, 4520);
 			_Label25.Name = "Label25";
 			_Label25.Size = new Size(100, 20);
 			// 
 			// LabelNoImage
 			// 
-			LabelNoImage.Location = new Point(760, 4526);
+			LabelNoImage.Location = new Point(760, 4520);
 			LabelNoImage.Name = "LabelNoImage";
 			LabelNoImage.Size = new Size(100, 20);
 			// 
 			// LabelST
 			// 
-			LabelST.Location = new Point(866, 4526);
+			LabelST.Location = new Point(866, 4520);
 			LabelST.Name = "LabelST";
 			LabelST.Size = new Size(100, 20);
 			// 
 			// LabelTermST
 			// 
-			LabelTermST.Location = new Point(972, 4526);
+			LabelTermST.Location = new Point(972, 4520);
 			LabelTermST.Name = "LabelTermST";
 			LabelTermST.Size = new Size(100, 20);
 			// 
 			// LabelIryohi
 			// 
-			LabelIryohi.Location = new Point(1078, 4526);
+			LabelIryohi.Location = new Point(1078, 4520);
 			LabelIryohi.Name = "LabelIryohi";
 			LabelIryohi.Size = new Size(100, 20);
 			// 
 			// Label2
 			// 
-			withEventsField_Label2.Location = new Point(8, 4552);
+			withEventsField_Label2.Location = new Point(8, 4546);
 			withEventsField_Label2.Name = "Label2";
 			withEventsField_Label2.Size = new Size(100, 20);
 			// 
 			// Label1
 			// 
-			withEventsField_Label1.Location = new Point(114, 4552);
+			withEventsField_Label1.Location = new Point(114, 4546);
 			withEventsField_Label1.Name = "Label1";
 			withEventsField_Label1.Size = new Size(100, 20);
 			// 
 			// GroupBox1
 			// 
-			withEventsField_GroupBox1.Location = new Point(220, 4552);
+			withEventsField_GroupBox1.Location = new Point(220, 4546);
 			withEventsField_GroupBox1.Name = "GroupBox1";
 			withEventsField_GroupBox1.Size = new Size(60, 40);
 			withEventsField_GroupBox1.TabStop = false;
 			// 
 			// StateNone
 			// 
-			withEventsField_StateNone.Location = new Point(286, 4552);
+			withEventsField_StateNone.Location = new Point(286, 4546);
 			withEventsField_StateNone.Name = "StateNone";
 			withEventsField_StateNone.Size = new Size(110, 20);
 			withEventsField_StateNone.Text = "state none";
@@ -4491,7 +4417,7 @@ namespace EvviZo
 			// 
 			// StateBothTra
 			// 
-			withEventsField_StateBothTra.Location = new Point(402, 4552);
+			withEventsField_StateBothTra.Location = new Point(402, 4546);
 			withEventsField_StateBothTra.Name = "StateBothTra";
 			withEventsField_StateBothTra.Size = new Size(110, 20);
 			withEventsField_StateBothTra.Text = "state both tra";
@@ -4499,13 +4425,13 @@ namespace EvviZo
 			// 
 			// Label17
 			// 
-			withEventsField_Label17.Location = new Point(518, 4552);
+			withEventsField_Label17.Location = new Point(518, 4546);
 			withEventsField_Label17.Name = "Label17";
 			withEventsField_Label17.Size = new Size(100, 20);
 			// 
 			// BSearch
 			// 
-			withEventsField_BSearch.Location = new Point(624, 4552);
+			withEventsField_BSearch.Location = new Point(624, 4546);
 			withEventsField_BSearch.Name = "BSearch";
 			withEventsField_BSearch.Size = new Size(90, 26);
 			withEventsField_BSearch.Text = "検索";
@@ -4513,7 +4439,7 @@ namespace EvviZo
 			// 
 			// BSearchcb
 			// 
-			withEventsField_BSearchcb.Location = new Point(720, 4552);
+			withEventsField_BSearchcb.Location = new Point(720, 4546);
 			withEventsField_BSearchcb.Name = "BSearchcb";
 			withEventsField_BSearchcb.Size = new Size(90, 26);
 			withEventsField_BSearchcb.Text = "b searchcb";
@@ -4521,96 +4447,94 @@ namespace EvviZo
 			// 
 			// Panel7
 			// 
-			withEventsField_Panel7.Location = new Point(816, 4552);
+			withEventsField_Panel7.Location = new Point(816, 4546);
 			withEventsField_Panel7.Name = "Panel7";
 			withEventsField_Panel7.Size = new Size(60, 40);
 			// 
 			// Label10
 			// 
-			withEventsField_Label10.Location = new Point(882, 4552);
+			withEventsField_Label10.Location = new Point(882, 4546);
 			withEventsField_Label10.Name = "Label10";
 			withEventsField_Label10.Size = new Size(100, 20);
 			// 
 			// Label8
 			// 
-			withEventsField_Label8.Location = new Point(988, 4552);
+			withEventsField_Label8.Location = new Point(988, 4546);
 			withEventsField_Label8.Name = "Label8";
 			withEventsField_Label8.Size = new Size(100, 20);
 			// 
 			// Label6
 			// 
-			withEventsField_Label6.Location = new Point(1094, 4552);
+			withEventsField_Label6.Location = new Point(1094, 4546);
 			withEventsField_Label6.Name = "Label6";
 			withEventsField_Label6.Size = new Size(100, 20);
 			// 
 			// Label57
 			// 
-			withEventsField_Label57.Location = new Point(8, 4598);
+			withEventsField_Label57.Location = new Point(8, 4592);
 			withEventsField_Label57.Name = "Label57";
 			withEventsField_Label57.Size = new Size(100, 20);
 			// 
 			// Label61
 			// 
-			withEventsField_Label61.Location = new Point(114, 4598);
+			withEventsField_Label61.Location = new Point(114, 4592);
 			withEventsField_Label61.Name = "Label61";
 			withEventsField_Label61.Size = new Size(100, 20);
 			// 
 			// BPet
 			// 
-			withEventsField_BPet.Location = new Point(220, 4598);
+			withEventsField_BPet.Location = new Point(220, 4592);
 			withEventsField_BPet.Name = "BPet";
 			withEventsField_BPet.Size = new Size(90, 26);
-			withEventsField_BPet.Text = "b pet";
 			withEventsField_BPet.UseVisualStyleBackColor = true;
 			// 
 			// BHos
 			// 
-			withEventsField_BHos.Location = new Point(316, 4598);
+			withEventsField_BHos.Location = new Point(316, 4592);
 			withEventsField_BHos.Name = "BHos";
 			withEventsField_BHos.Size = new Size(90, 26);
-			withEventsField_BHos.Text = "b hos";
 			withEventsField_BHos.UseVisualStyleBackColor = true;
 			// 
 			// GroupBox78
 			// 
-			withEventsField_GroupBox78.Location = new Point(412, 4598);
+			withEventsField_GroupBox78.Location = new Point(412, 4592);
 			withEventsField_GroupBox78.Name = "GroupBox78";
 			withEventsField_GroupBox78.Size = new Size(60, 40);
 			withEventsField_GroupBox78.TabStop = false;
 			// 
 			// Label13
 			// 
-			withEventsField_Label13.Location = new Point(478, 4598);
+			withEventsField_Label13.Location = new Point(478, 4592);
 			withEventsField_Label13.Name = "Label13";
 			withEventsField_Label13.Size = new Size(100, 20);
 			// 
 			// Label11
 			// 
-			withEventsField_Label11.Location = new Point(584, 4598);
+			withEventsField_Label11.Location = new Point(584, 4592);
 			withEventsField_Label11.Name = "Label11";
 			withEventsField_Label11.Size = new Size(100, 20);
 			// 
 			// SortKeyCB
 			// 
-			withEventsField_SortKeyCB.Location = new Point(690, 4598);
+			withEventsField_SortKeyCB.Location = new Point(690, 4592);
 			withEventsField_SortKeyCB.Name = "SortKeyCB";
 			withEventsField_SortKeyCB.Size = new Size(120, 22);
 			// 
 			// Panel14
 			// 
-			withEventsField_Panel14.Location = new Point(816, 4598);
+			withEventsField_Panel14.Location = new Point(816, 4592);
 			withEventsField_Panel14.Name = "Panel14";
 			withEventsField_Panel14.Size = new Size(60, 40);
 			// 
 			// Panel15
 			// 
-			withEventsField_Panel15.Location = new Point(882, 4598);
+			withEventsField_Panel15.Location = new Point(882, 4592);
 			withEventsField_Panel15.Name = "Panel15";
 			withEventsField_Panel15.Size = new Size(60, 40);
 			// 
 			// BRecheck
 			// 
-			withEventsField_BRecheck.Location = new Point(948, 4598);
+			withEventsField_BRecheck.Location = new Point(948, 4592);
 			withEventsField_BRecheck.Name = "BRecheck";
 			withEventsField_BRecheck.Size = new Size(90, 26);
 			withEventsField_BRecheck.Text = "b recheck";
@@ -4618,15 +4542,14 @@ namespace EvviZo
 			// 
 			// VIPCheck
 			// 
-			withEventsField_VIPCheck.Location = new Point(1044, 4598);
+			withEventsField_VIPCheck.Location = new Point(1044, 4592);
 			withEventsField_VIPCheck.Name = "VIPCheck";
 			withEventsField_VIPCheck.Size = new Size(110, 20);
-			withEventsField_VIPCheck.Text = "vip";
 			withEventsField_VIPCheck.AutoSize = true;
 			// 
 			// BDelete
 			// 
-			withEventsField_BDelete.Location = new Point(1160, 4598);
+			withEventsField_BDelete.Location = new Point(1160, 4592);
 			withEventsField_BDelete.Name = "BDelete";
 			withEventsField_BDelete.Size = new Size(90, 26);
 			withEventsField_BDelete.Text = "削除";
@@ -4634,7 +4557,7 @@ namespace EvviZo
 			// 
 			// BCopy
 			// 
-			withEventsField_BCopy.Location = new Point(8, 4644);
+			withEventsField_BCopy.Location = new Point(8, 4638);
 			withEventsField_BCopy.Name = "BCopy";
 			withEventsField_BCopy.Size = new Size(90, 26);
 			withEventsField_BCopy.Text = "b copy";
@@ -4642,20 +4565,20 @@ namespace EvviZo
 			// 
 			// HistoryGrid
 			// 
-			withEventsField_HistoryGrid.Location = new Point(104, 4644);
+			withEventsField_HistoryGrid.Location = new Point(104, 4638);
 			withEventsField_HistoryGrid.Name = "HistoryGrid";
 			withEventsField_HistoryGrid.Size = new Size(400, 160);
 			// 
 			// GroupBox79
 			// 
-			withEventsField_GroupBox79.Location = new Point(510, 4644);
+			withEventsField_GroupBox79.Location = new Point(510, 4638);
 			withEventsField_GroupBox79.Name = "GroupBox79";
 			withEventsField_GroupBox79.Size = new Size(60, 40);
 			withEventsField_GroupBox79.TabStop = false;
 			// 
 			// Check_UserDateFix_Open
 			// 
-			withEventsField_Check_UserDateFix_Open.Location = new Point(576, 4644);
+			withEventsField_Check_UserDateFix_Open.Location = new Point(576, 4638);
 			withEventsField_Check_UserDateFix_Open.Name = "Check_UserDateFix_Open";
 			withEventsField_Check_UserDateFix_Open.Size = new Size(110, 20);
 			withEventsField_Check_UserDateFix_Open.Text = "user date fix open";
@@ -4663,7 +4586,7 @@ namespace EvviZo
 			// 
 			// Check_UserDateFix_Crea
 			// 
-			withEventsField_Check_UserDateFix_Crea.Location = new Point(692, 4644);
+			withEventsField_Check_UserDateFix_Crea.Location = new Point(692, 4638);
 			withEventsField_Check_UserDateFix_Crea.Name = "Check_UserDateFix_Crea";
 			withEventsField_Check_UserDateFix_Crea.Size = new Size(110, 20);
 			withEventsField_Check_UserDateFix_Crea.Text = "user date fix crea";
@@ -4671,7 +4594,7 @@ namespace EvviZo
 			// 
 			// Check_UserDateFix_Close
 			// 
-			withEventsField_Check_UserDateFix_Close.Location = new Point(808, 4644);
+			withEventsField_Check_UserDateFix_Close.Location = new Point(808, 4638);
 			withEventsField_Check_UserDateFix_Close.Name = "Check_UserDateFix_Close";
 			withEventsField_Check_UserDateFix_Close.Size = new Size(110, 20);
 			withEventsField_Check_UserDateFix_Close.Text = "user date fix close";
@@ -4679,7 +4602,7 @@ namespace EvviZo
 			// 
 			// Check_UserDateFix_Final
 			// 
-			withEventsField_Check_UserDateFix_Final.Location = new Point(924, 4644);
+			withEventsField_Check_UserDateFix_Final.Location = new Point(924, 4638);
 			withEventsField_Check_UserDateFix_Final.Name = "Check_UserDateFix_Final";
 			withEventsField_Check_UserDateFix_Final.Size = new Size(110, 20);
 			withEventsField_Check_UserDateFix_Final.Text = "user date fix final";
@@ -4687,7 +4610,7 @@ namespace EvviZo
 			// 
 			// AllViewCheck
 			// 
-			withEventsField_AllViewCheck.Location = new Point(1040, 4644);
+			withEventsField_AllViewCheck.Location = new Point(1040, 4638);
 			withEventsField_AllViewCheck.Name = "AllViewCheck";
 			withEventsField_AllViewCheck.Size = new Size(110, 20);
 			withEventsField_AllViewCheck.Text = "all view";
@@ -4695,7 +4618,7 @@ namespace EvviZo
 			// 
 			// BFilter
 			// 
-			withEventsField_BFilter.Location = new Point(1156, 4644);
+			withEventsField_BFilter.Location = new Point(1156, 4638);
 			withEventsField_BFilter.Name = "BFilter";
 			withEventsField_BFilter.Size = new Size(90, 26);
 			withEventsField_BFilter.Text = "絞込";
@@ -4703,62 +4626,59 @@ namespace EvviZo
 			// 
 			// txt_FilterKeyword
 			// 
-			withEventsField_txt_FilterKeyword.Location = new Point(8, 4810);
+			withEventsField_txt_FilterKeyword.Location = new Point(8, 4804);
 			withEventsField_txt_FilterKeyword.Name = "txt_FilterKeyword";
 			withEventsField_txt_FilterKeyword.Size = new Size(100, 22);
 			// 
 			// GroupBox80
 			// 
-			withEventsField_GroupBox80.Location = new Point(114, 4810);
+			withEventsField_GroupBox80.Location = new Point(114, 4804);
 			withEventsField_GroupBox80.Name = "GroupBox80";
 			withEventsField_GroupBox80.Size = new Size(60, 40);
 			withEventsField_GroupBox80.TabStop = false;
 			// 
 			// FilOptAll
 			// 
-			withEventsField_FilOptAll.Location = new Point(180, 4810);
+			withEventsField_FilOptAll.Location = new Point(180, 4804);
 			withEventsField_FilOptAll.Name = "FilOptAll";
 			withEventsField_FilOptAll.Size = new Size(110, 20);
-			withEventsField_FilOptAll.Text = "fil opt all";
 			withEventsField_FilOptAll.AutoSize = true;
 			// 
 			// FilOptTri
 			// 
-			withEventsField_FilOptTri.Location = new Point(296, 4810);
+			withEventsField_FilOptTri.Location = new Point(296, 4804);
 			withEventsField_FilOptTri.Name = "FilOptTri";
 			withEventsField_FilOptTri.Size = new Size(110, 20);
-			withEventsField_FilOptTri.Text = "fil opt tri";
 			withEventsField_FilOptTri.AutoSize = true;
 			// 
 			// FilOptVie
 			// 
-			withEventsField_FilOptVie.Location = new Point(412, 4810);
+			withEventsField_FilOptVie.Location = new Point(412, 4804);
 			withEventsField_FilOptVie.Name = "FilOptVie";
 			withEventsField_FilOptVie.Size = new Size(110, 20);
-			withEventsField_FilOptVie.Text = "fil opt vie";
 			withEventsField_FilOptVie.AutoSize = true;
 			// 
 			// Panel4
 			// 
-			withEventsField_Panel4.Location = new Point(528, 4810);
+			withEventsField_Panel4.Location = new Point(528, 4804);
 			withEventsField_Panel4.Name = "Panel4";
 			withEventsField_Panel4.Size = new Size(60, 40);
 			// 
 			// Label4
 			// 
-			withEventsField_Label4.Location = new Point(594, 4810);
+			withEventsField_Label4.Location = new Point(594, 4804);
 			withEventsField_Label4.Name = "Label4";
 			withEventsField_Label4.Size = new Size(100, 20);
 			// 
 			// Label14
 			// 
-			withEventsField_Label14.Location = new Point(700, 4810);
+			withEventsField_Label14.Location = new Point(700, 4804);
 			withEventsField_Label14.Name = "Label14";
 			withEventsField_Label14.Size = new Size(100, 20);
 			// 
 			// StateBothOut
 			// 
-			withEventsField_StateBothOut.Location = new Point(806, 4810);
+			withEventsField_StateBothOut.Location = new Point(806, 4804);
 			withEventsField_StateBothOut.Name = "StateBothOut";
 			withEventsField_StateBothOut.Size = new Size(110, 20);
 			withEventsField_StateBothOut.Text = "state both out";
@@ -4766,13 +4686,13 @@ namespace EvviZo
 			// 
 			// Label62
 			// 
-			withEventsField_Label62.Location = new Point(922, 4810);
+			withEventsField_Label62.Location = new Point(922, 4804);
 			withEventsField_Label62.Name = "Label62";
 			withEventsField_Label62.Size = new Size(100, 20);
 			// 
 			// CableFilOut
 			// 
-			withEventsField_CableFilOut.Location = new Point(1028, 4810);
+			withEventsField_CableFilOut.Location = new Point(1028, 4804);
 			withEventsField_CableFilOut.Name = "CableFilOut";
 			withEventsField_CableFilOut.Size = new Size(110, 20);
 			withEventsField_CableFilOut.Text = "cable fil out";
@@ -4780,7 +4700,7 @@ namespace EvviZo
 			// 
 			// BCableFilter
 			// 
-			withEventsField_BCableFilter.Location = new Point(1144, 4810);
+			withEventsField_BCableFilter.Location = new Point(1144, 4804);
 			withEventsField_BCableFilter.Name = "BCableFilter";
 			withEventsField_BCableFilter.Size = new Size(90, 26);
 			withEventsField_BCableFilter.Text = "絞込";
@@ -4788,26 +4708,26 @@ namespace EvviZo
 			// 
 			// GroupBox81
 			// 
-			withEventsField_GroupBox81.Location = new Point(8, 4856);
+			withEventsField_GroupBox81.Location = new Point(8, 4850);
 			withEventsField_GroupBox81.Name = "GroupBox81";
 			withEventsField_GroupBox81.Size = new Size(60, 40);
 			withEventsField_GroupBox81.TabStop = false;
 			// 
 			// Label12
 			// 
-			withEventsField_Label12.Location = new Point(74, 4856);
+			withEventsField_Label12.Location = new Point(74, 4850);
 			withEventsField_Label12.Name = "Label12";
 			withEventsField_Label12.Size = new Size(100, 20);
 			// 
 			// SickNameHi
 			// 
-			withEventsField_SickNameHi.Location = new Point(180, 4856);
+			withEventsField_SickNameHi.Location = new Point(180, 4850);
 			withEventsField_SickNameHi.Name = "SickNameHi";
 			withEventsField_SickNameHi.Size = new Size(100, 22);
 			// 
 			// SickNameHiSearch
 			// 
-			withEventsField_SickNameHiSearch.Location = new Point(286, 4856);
+			withEventsField_SickNameHiSearch.Location = new Point(286, 4850);
 			withEventsField_SickNameHiSearch.Name = "SickNameHiSearch";
 			withEventsField_SickNameHiSearch.Size = new Size(90, 26);
 			withEventsField_SickNameHiSearch.Text = "検索";
@@ -4815,13 +4735,13 @@ namespace EvviZo
 			// 
 			// SickNameHiL
 			// 
-			withEventsField_SickNameHiL.Location = new Point(382, 4856);
+			withEventsField_SickNameHiL.Location = new Point(382, 4850);
 			withEventsField_SickNameHiL.Name = "SickNameHiL";
 			withEventsField_SickNameHiL.Size = new Size(100, 20);
 			// 
 			// Panel6
 			// 
-			withEventsField_Panel6.Location = new Point(488, 4856);
+			withEventsField_Panel6.Location = new Point(488, 4850);
 			withEventsField_Panel6.Name = "Panel6";
 			withEventsField_Panel6.Size = new Size(60, 40);
 			// 
@@ -4829,7 +4749,7 @@ namespace EvviZo
 			// 
 			withEventsField_C1DockingTab1.Controls.Add(withEventsField_C1DockingTabPage1);
 			withEventsField_C1DockingTab1.Controls.Add(withEventsField_C1DockingTabPage2);
-			withEventsField_C1DockingTab1.Location = new Point(554, 4856);
+			withEventsField_C1DockingTab1.Location = new Point(554, 4850);
 			withEventsField_C1DockingTab1.Name = "C1DockingTab1";
 			withEventsField_C1DockingTab1.Size = new Size(640, 400);
 			// 
@@ -4839,7 +4759,6 @@ namespace EvviZo
 			withEventsField_C1DockingTabPage1.Location = new Point(1, 24);
 			withEventsField_C1DockingTabPage1.Name = "C1DockingTabPage1";
 			withEventsField_C1DockingTabPage1.Size = new Size(122, 40);
-			withEventsField_C1DockingTabPage1.Text = "c 1 docking tab page 1";
 			// 
 			// CName
 			// 
@@ -4852,36 +4771,35 @@ namespace EvviZo
 			withEventsField_C1DockingTabPage2.Location = new Point(1, 24);
 			withEventsField_C1DockingTabPage2.Name = "C1DockingTabPage2";
 			withEventsField_C1DockingTabPage2.Size = new Size(60, 40);
-			withEventsField_C1DockingTabPage2.Text = "c 1 docking tab page 2";
 			// 
 			// GroupBox22
 			// 
-			withEventsField_GroupBox22.Location = new Point(1200, 4856);
+			withEventsField_GroupBox22.Location = new Point(1200, 4850);
 			withEventsField_GroupBox22.Name = "GroupBox22";
 			withEventsField_GroupBox22.Size = new Size(60, 40);
 			withEventsField_GroupBox22.TabStop = false;
 			// 
 			// ToLastDays
 			// 
-			withEventsField_ToLastDays.Location = new Point(8, 5262);
+			withEventsField_ToLastDays.Location = new Point(8, 5256);
 			withEventsField_ToLastDays.Name = "ToLastDays";
 			withEventsField_ToLastDays.Size = new Size(100, 22);
 			// 
 			// FromLastDays
 			// 
-			withEventsField_FromLastDays.Location = new Point(114, 5262);
+			withEventsField_FromLastDays.Location = new Point(114, 5256);
 			withEventsField_FromLastDays.Name = "FromLastDays";
 			withEventsField_FromLastDays.Size = new Size(100, 22);
 			// 
 			// LastTreatmentType
 			// 
-			withEventsField_LastTreatmentType.Location = new Point(220, 5262);
+			withEventsField_LastTreatmentType.Location = new Point(220, 5256);
 			withEventsField_LastTreatmentType.Name = "LastTreatmentType";
 			withEventsField_LastTreatmentType.Size = new Size(100, 22);
 			// 
 			// BLastDayCheck
 			// 
-			withEventsField_BLastDayCheck.Location = new Point(326, 5262);
+			withEventsField_BLastDayCheck.Location = new Point(326, 5256);
 			withEventsField_BLastDayCheck.Name = "BLastDayCheck";
 			withEventsField_BLastDayCheck.Size = new Size(90, 26);
 			withEventsField_BLastDayCheck.Text = "b last day";
@@ -4889,50 +4807,50 @@ namespace EvviZo
 			// 
 			// Label5
 			// 
-			withEventsField_Label5.Location = new Point(422, 5262);
+			withEventsField_Label5.Location = new Point(422, 5256);
 			withEventsField_Label5.Name = "Label5";
 			withEventsField_Label5.Size = new Size(100, 20);
 			// 
 			// Label7
 			// 
-			withEventsField_Label7.Location = new Point(528, 5262);
+			withEventsField_Label7.Location = new Point(528, 5256);
 			withEventsField_Label7.Name = "Label7";
 			withEventsField_Label7.Size = new Size(100, 20);
 			// 
 			// Label58
 			// 
-			withEventsField_Label58.Location = new Point(634, 5262);
+			withEventsField_Label58.Location = new Point(634, 5256);
 			withEventsField_Label58.Name = "Label58";
 			withEventsField_Label58.Size = new Size(100, 20);
 			// 
 			// Label60
 			// 
-			withEventsField_Label60.Location = new Point(740, 5262);
+			withEventsField_Label60.Location = new Point(740, 5256);
 			withEventsField_Label60.Name = "Label60";
 			withEventsField_Label60.Size = new Size(100, 20);
 			// 
 			// Label3
 			// 
-			withEventsField_Label3.Location = new Point(846, 5262);
+			withEventsField_Label3.Location = new Point(846, 5256);
 			withEventsField_Label3.Name = "Label3";
 			withEventsField_Label3.Size = new Size(100, 20);
 			// 
 			// Label9
 			// 
-			withEventsField_Label9.Location = new Point(952, 5262);
+			withEventsField_Label9.Location = new Point(952, 5256);
 			withEventsField_Label9.Name = "Label9";
 			withEventsField_Label9.Size = new Size(100, 20);
 			// 
 			// GroupBox59
 			// 
-			withEventsField_GroupBox59.Location = new Point(1058, 5262);
+			withEventsField_GroupBox59.Location = new Point(1058, 5256);
 			withEventsField_GroupBox59.Name = "GroupBox59";
 			withEventsField_GroupBox59.Size = new Size(60, 40);
 			withEventsField_GroupBox59.TabStop = false;
 			// 
 			// BSetSickName
 			// 
-			withEventsField_BSetSickName.Location = new Point(1124, 5262);
+			withEventsField_BSetSickName.Location = new Point(1124, 5256);
 			withEventsField_BSetSickName.Name = "BSetSickName";
 			withEventsField_BSetSickName.Size = new Size(90, 26);
 			withEventsField_BSetSickName.Text = "b set sick name";
@@ -4940,25 +4858,25 @@ namespace EvviZo
 			// 
 			// SickName
 			// 
-			withEventsField_SickName.Location = new Point(8, 5308);
+			withEventsField_SickName.Location = new Point(8, 5302);
 			withEventsField_SickName.Name = "SickName";
 			withEventsField_SickName.Size = new Size(100, 22);
 			// 
 			// Label63
 			// 
-			withEventsField_Label63.Location = new Point(114, 5308);
+			withEventsField_Label63.Location = new Point(114, 5302);
 			withEventsField_Label63.Name = "Label63";
 			withEventsField_Label63.Size = new Size(100, 20);
 			// 
 			// Label49
 			// 
-			withEventsField_Label49.Location = new Point(220, 5308);
+			withEventsField_Label49.Location = new Point(220, 5302);
 			withEventsField_Label49.Name = "Label49";
 			withEventsField_Label49.Size = new Size(100, 20);
 			// 
 			// buttonProjectDate
 			// 
-			withEventsField_buttonProjectDate.Location = new Point(326, 5308);
+			withEventsField_buttonProjectDate.Location = new Point(326, 5302);
 			withEventsField_buttonProjectDate.Name = "buttonProjectDate";
 			withEventsField_buttonProjectDate.Size = new Size(90, 26);
 			withEventsField_buttonProjectDate.Text = "project date";
@@ -4966,25 +4884,25 @@ namespace EvviZo
 			// 
 			// Panel16
 			// 
-			withEventsField_Panel16.Location = new Point(422, 5308);
+			withEventsField_Panel16.Location = new Point(422, 5302);
 			withEventsField_Panel16.Name = "Panel16";
 			withEventsField_Panel16.Size = new Size(60, 40);
 			// 
 			// WebBrowser1
 			// 
-			withEventsField_WebBrowser1.Location = new Point(488, 5308);
+			withEventsField_WebBrowser1.Location = new Point(488, 5302);
 			withEventsField_WebBrowser1.Name = "WebBrowser1";
 			withEventsField_WebBrowser1.Size = new Size(480, 320);
 			// 
 			// Label59
 			// 
-			withEventsField_Label59.Location = new Point(974, 5308);
+			withEventsField_Label59.Location = new Point(974, 5302);
 			withEventsField_Label59.Name = "Label59";
 			withEventsField_Label59.Size = new Size(100, 20);
 			// 
 			// BLastDayCheckClear
 			// 
-			withEventsField_BLastDayCheckClear.Location = new Point(1080, 5308);
+			withEventsField_BLastDayCheckClear.Location = new Point(1080, 5302);
 			withEventsField_BLastDayCheckClear.Name = "BLastDayCheckClear";
 			withEventsField_BLastDayCheckClear.Size = new Size(90, 26);
 			withEventsField_BLastDayCheckClear.Text = "クリア";
@@ -4992,7 +4910,7 @@ namespace EvviZo
 			// 
 			// nomiPrintButton
 			// 
-			nomiPrintButton.Location = new Point(8, 5634);
+			nomiPrintButton.Location = new Point(8, 5628);
 			nomiPrintButton.Name = "nomiPrintButton";
 			nomiPrintButton.Size = new Size(90, 26);
 			nomiPrintButton.Text = "印刷";
@@ -5001,7 +4919,7 @@ namespace EvviZo
 			// 
 			// nomiDelButton
 			// 
-			nomiDelButton.Location = new Point(104, 5634);
+			nomiDelButton.Location = new Point(104, 5628);
 			nomiDelButton.Name = "nomiDelButton";
 			nomiDelButton.Size = new Size(90, 26);
 			nomiDelButton.Text = "削除";
@@ -5010,44 +4928,44 @@ namespace EvviZo
 			// 
 			// label65
 			// 
-			label65.Location = new Point(200, 5634);
+			label65.Location = new Point(200, 5628);
 			label65.Name = "label65";
 			label65.Size = new Size(100, 20);
 			// 
 			// label66
 			// 
-			label66.Location = new Point(306, 5634);
+			label66.Location = new Point(306, 5628);
 			label66.Name = "label66";
 			label66.Size = new Size(100, 20);
 			// 
 			// kyInjectNoLabel
 			// 
-			kyInjectNoLabel.Location = new Point(412, 5634);
+			kyInjectNoLabel.Location = new Point(412, 5628);
 			kyInjectNoLabel.Name = "kyInjectNoLabel";
 			kyInjectNoLabel.Size = new Size(100, 20);
 			// 
 			// kyDateLabel
 			// 
-			kyDateLabel.Location = new Point(518, 5634);
+			kyDateLabel.Location = new Point(518, 5628);
 			kyDateLabel.Name = "kyDateLabel";
 			kyDateLabel.Size = new Size(100, 20);
 			// 
 			// label63
 			// 
-			label63.Location = new Point(624, 5634);
+			label63.Location = new Point(624, 5628);
 			label63.Name = "label63";
 			label63.Size = new Size(100, 20);
 			// 
 			// kyInjectNoCapLabel
 			// 
-			kyInjectNoCapLabel.Location = new Point(730, 5634);
+			kyInjectNoCapLabel.Location = new Point(730, 5628);
 			kyInjectNoCapLabel.Name = "kyInjectNoCapLabel";
 			kyInjectNoCapLabel.Size = new Size(100, 20);
 			kyInjectNoCapLabel.Text = "ky inject no";
 			// 
 			// vaNewDropDownButton
 			// 
-			vaNewDropDownButton.Location = new Point(836, 5634);
+			vaNewDropDownButton.Location = new Point(836, 5628);
 			vaNewDropDownButton.Name = "vaNewDropDownButton";
 			vaNewDropDownButton.Size = new Size(90, 26);
 			vaNewDropDownButton.Text = "新規";
@@ -5056,7 +4974,7 @@ namespace EvviZo
 			// 
 			// nomiDropDownButton
 			// 
-			nomiDropDownButton.Location = new Point(932, 5634);
+			nomiDropDownButton.Location = new Point(932, 5628);
 			nomiDropDownButton.Name = "nomiDropDownButton";
 			nomiDropDownButton.Size = new Size(90, 26);
 			nomiDropDownButton.Text = "nomi drop";
@@ -5065,7 +4983,7 @@ namespace EvviZo
 			// 
 			// fiDropDownButton
 			// 
-			fiDropDownButton.Location = new Point(1028, 5634);
+			fiDropDownButton.Location = new Point(1028, 5628);
 			fiDropDownButton.Name = "fiDropDownButton";
 			fiDropDownButton.Size = new Size(90, 26);
 			fiDropDownButton.Text = "fi drop";
@@ -5085,7 +5003,7 @@ namespace EvviZo
 			imageDataPanel.Controls.Add(imageDataImgRadio);
 			imageDataPanel.Controls.Add(imageDataPanelC);
 			imageDataPanel.Controls.Add(imageDataPagePanel);
-			imageDataPanel.Location = new Point(8, 5666);
+			imageDataPanel.Location = new Point(8, 5660);
 			imageDataPanel.Name = "imageDataPanel";
 			imageDataPanel.Size = new Size(522, 148);
 			// 
@@ -5100,7 +5018,6 @@ namespace EvviZo
 			imageDataNextPageButton.Location = new Point(74, 8);
 			imageDataNextPageButton.Name = "imageDataNextPageButton";
 			imageDataNextPageButton.Size = new Size(90, 26);
-			imageDataNextPageButton.Text = "image data next";
 			imageDataNextPageButton.UseVisualStyleBackColor = true;
 			// 
 			// imageDataPrevPageButton
@@ -5108,7 +5025,6 @@ namespace EvviZo
 			imageDataPrevPageButton.Location = new Point(170, 8);
 			imageDataPrevPageButton.Name = "imageDataPrevPageButton";
 			imageDataPrevPageButton.Size = new Size(90, 26);
-			imageDataPrevPageButton.Text = "image data prev";
 			imageDataPrevPageButton.UseVisualStyleBackColor = true;
 			// 
 			// imageDataPanelA
@@ -5185,13 +5101,13 @@ namespace EvviZo
 			// 
 			// datetimeGrid
 			// 
-			datetimeGrid.Location = new Point(536, 5666);
+			datetimeGrid.Location = new Point(536, 5660);
 			datetimeGrid.Name = "datetimeGrid";
 			datetimeGrid.Size = new Size(400, 160);
 			// 
 			// oneGrid
 			// 
-			oneGrid.Location = new Point(8, 5832);
+			oneGrid.Location = new Point(8, 5826);
 			oneGrid.Name = "oneGrid";
 			oneGrid.Size = new Size(400, 160);
 			// 
@@ -5200,7 +5116,7 @@ namespace EvviZo
 			typicalPanel.Controls.Add(typical1Radio);
 			typicalPanel.Controls.Add(typical3Radio);
 			typicalPanel.Controls.Add(typical2Radio);
-			typicalPanel.Location = new Point(414, 5832);
+			typicalPanel.Location = new Point(414, 5826);
 			typicalPanel.Name = "typicalPanel";
 			typicalPanel.Size = new Size(364, 40);
 			// 
@@ -5230,85 +5146,115 @@ namespace EvviZo
 			// 
 			// label61
 			// 
-			label61.Location = new Point(784, 5832);
+			label61.Location = new Point(784, 5826);
 			label61.Name = "label61";
 			label61.Size = new Size(100, 20);
 			// 
 			// label72
 			// 
-			label72.Location = new Point(890, 5832);
+			label72.Location = new Point(890, 5826);
 			label72.Name = "label72";
 			label72.Size = new Size(100, 20);
 			// 
 			// label74
 			// 
-			label74.Location = new Point(996, 5832);
+			label74.Location = new Point(996, 5826);
 			label74.Name = "label74";
 			label74.Size = new Size(100, 20);
 			// 
 			// label77
 			// 
-			label77.Location = new Point(1102, 5832);
+			label77.Location = new Point(1102, 5826);
 			label77.Name = "label77";
 			label77.Size = new Size(100, 20);
 			// 
 			// label78
 			// 
-			label78.Location = new Point(8, 5998);
+			label78.Location = new Point(8, 5992);
 			label78.Name = "label78";
 			label78.Size = new Size(100, 20);
 			// 
 			// label80
 			// 
-			label80.Location = new Point(114, 5998);
+			label80.Location = new Point(114, 5992);
 			label80.Name = "label80";
 			label80.Size = new Size(100, 20);
 			// 
 			// label81
 			// 
-			label81.Location = new Point(220, 5998);
+			label81.Location = new Point(220, 5992);
 			label81.Name = "label81";
 			label81.Size = new Size(100, 20);
 			// 
 			// Button1
 			// 
-			_Button1.Location = new Point(326, 5998);
+			_Button1.Location = new Point(326, 5992);
 			_Button1.Name = "Button1";
 			_Button1.Size = new Size(90, 26);
 			_Button1.UseVisualStyleBackColor = true;
 			// 
 			// mrd
 			// 
-			mrd.Location = new Point(422, 5998);
+			mrd.Location = new Point(422, 5992);
 			mrd.Name = "mrd";
 			mrd.Size = new Size(60, 40);
 			mrd.TabStop = false;
 			// 
+			// mre
+			// 
+			mre.Location = new Point(488, 5992);
+			mre.Name = "mre";
+			mre.Size = new Size(90, 26);
+			mre.UseVisualStyleBackColor = true;
+			mre.Click += d6;
+			// 
 			// mrh
 			// 
-			mrh.Location = new Point(488, 5998);
+			mrh.Location = new Point(584, 5992);
 			mrh.Name = "mrh";
 			mrh.Size = new Size(60, 40);
 			mrh.TabStop = false;
 			// 
 			// mrp
 			// 
-			mrp.Location = new Point(554, 5998);
+			mrp.Location = new Point(650, 5992);
 			mrp.Name = "mrp";
 			mrp.Size = new Size(60, 40);
 			mrp.TabStop = false;
 			// 
+			// mrr
+			// 
+			mrr.Location = new Point(716, 5992);
+			mrr.Name = "mrr";
+			mrr.Size = new Size(100, 22);
+			// 
+			// mrs
+			// 
+			mrs.Location = new Point(822, 5992);
+			mrs.Name = "mrs";
+			mrs.Size = new Size(90, 26);
+			mrs.UseVisualStyleBackColor = true;
+			mrs.Click += nbx;
+			// 
 			// mru
 			// 
-			mru.Location = new Point(620, 5998);
+			mru.Location = new Point(918, 5992);
 			mru.Name = "mru";
 			mru.Size = new Size(64, 64);
 			mru.MouseLeave += nbz;
 			mru.MouseEnter += nby;
 			// 
+			// msq
+			// 
+			msq.Location = new Point(988, 5992);
+			msq.Name = "msq";
+			msq.Size = new Size(110, 20);
+			msq.AutoSize = true;
+			msq.CheckedChanged += nbw;
+			// 
 			// mxh
 			// 
-			mxh.Location = new Point(690, 5998);
+			mxh.Location = new Point(8, 6062);
 			mxh.Name = "mxh";
 			mxh.Size = new Size(480, 320);
 			// 
@@ -5549,7 +5495,6 @@ namespace EvviZo
 			Controls.Add(mra);
 			Controls.Add(mrb);
 			Controls.Add(mrc);
-			Controls.Add(mre);
 			Controls.Add(mrf);
 			Controls.Add(mrg);
 			Controls.Add(mri);
@@ -5560,8 +5505,6 @@ namespace EvviZo
 			Controls.Add(mrn);
 			Controls.Add(mro);
 			Controls.Add(mrq);
-			Controls.Add(mrr);
-			Controls.Add(mrs);
 			Controls.Add(mrt);
 			Controls.Add(mrv);
 			Controls.Add(mrw);
@@ -5582,7 +5525,6 @@ namespace EvviZo
 			Controls.Add(msn);
 			Controls.Add(mso);
 			Controls.Add(msp);
-			Controls.Add(msq);
 			Controls.Add(LabelStTerm);
 			Controls.Add(LabelEdTerm);
 			Controls.Add(LabeltodaysHistory);
@@ -5734,9 +5676,13 @@ namespace EvviZo
 			Controls.Add(label81);
 			Controls.Add(_Button1);
 			Controls.Add(mrd);
+			Controls.Add(mre);
 			Controls.Add(mrh);
 			Controls.Add(mrp);
+			Controls.Add(mrr);
+			Controls.Add(mrs);
 			Controls.Add(mru);
+			Controls.Add(msq);
 			Controls.Add(mxh);
 			Name = "FormConsultHistory";
 			Text = "FormConsultHistory";

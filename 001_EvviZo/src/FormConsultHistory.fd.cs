@@ -26,9 +26,29 @@ namespace EvviZo
 			internal w tpk;
 			internal kh tpl;
 
+			internal string Name = "";
+			internal string DispType = "";
+
+			internal Label LBL_DATE
+			{
+				get { return tpc; }
+			}
+
+			// As Thumbnail.ErrMsg: the frame's visibility.
+			internal bool ErrMsg
+			{
+				get { return tpa.Visible; }
+				set { tpa.Visible = value; }
+			}
+
 			internal PanelEx PNL
 			{
 				get { return tpa; }
+			}
+
+			internal PictureBox PBX
+			{
+				get { return tpb; }
 			}
 
 			internal bool Perforation

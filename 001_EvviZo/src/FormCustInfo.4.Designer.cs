@@ -477,7 +477,7 @@ namespace EvviZo
                 {
                     this.a(fm_cust_current, new List<w.x>());
 
-                    global::w.e.ShowNotice(global::g.kk.alxi() + (!dialog.is_move ? global::g.kk.alxj() : global::g.kk.alxk()) + global::g.kk.akyi());
+                    global::w.e.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
                 }
 
                 System.Data.SqlClient.SqlConnection cn2 = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
@@ -711,8 +711,8 @@ namespace EvviZo
         /// </summary>
         private void ShowNoticeForm(string custno)
         {
-            global::w.ac.a = new FormNotice(custno);
-            global::w.ac.a.Show();
+            global::w.e.frm_notice = new FormNotice(custno);
+            global::w.e.frm_notice.Show();
             Activate(); // うしろに下がるエラーを抑止する
         }
 
@@ -721,12 +721,12 @@ namespace EvviZo
         ///     通知ウィンドウを閉じる。 </summary>
         private void CloseNoticeForm()
         {
-            if (global::w.ac.a == null)
+            if (global::w.e.frm_notice == null)
                 return;
 
-            global::w.ac.a.Close();
-            global::w.ac.a.Dispose();
-            global::w.ac.a = null;
+            global::w.e.frm_notice.Close();
+            global::w.e.frm_notice.Dispose();
+            global::w.e.frm_notice = null;
         }
 
         /// <summary>
@@ -755,7 +755,7 @@ namespace EvviZo
         private string GetImagePropertyText(Image image)
         {
             //  タグ ID を16進数 で 取得
-            int target_id = System.Convert.ToInt32(global::g.kk.ablr(), 16);
+            int target_id = System.Convert.ToInt32((string)global::g.kk.ablr(), 16);
 
             string return_str = "";
 
@@ -775,7 +775,7 @@ namespace EvviZo
                     return_str = return_str.Split(Convert.ToChar(" "))[0];
 
                     // 区切り文字を置換
-                    return_str = Strings.Replace(return_str, global::g.kk.zfm(), global::g.kk.xpw(), 1, 2, CompareMethod.Text);
+                    return_str = Strings.Replace(return_str, (string)global::g.kk.zfm(), (string)global::g.kk.xpw(), 1, 2, CompareMethod.Text);
                 }
             }
 

@@ -493,7 +493,7 @@ namespace EvviZo
 						try
 						{
 							int historyKey = Conversions.ToInteger(this.nre.Select((string)kk.afpy() + Conversions.ToString(specId))[0][(string)kk.yha()]);
-							global::w.e.a(historyKey, customerCode, specId, (string)kk.akwa(), (string)kk.afou(), (string)kk.aazf(), specSummary, "", 0m);
+							global::w.e.UpdateVitaCR_VFile_PetInf(historyKey, customerCode, specId, (string)kk.akwa(), (string)kk.afou(), (string)kk.aazf(), specSummary, "", 0m);
 						}
 						catch (Exception ex2)
 						{

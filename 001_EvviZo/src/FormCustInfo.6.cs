@@ -129,7 +129,7 @@ namespace EvviZo
                 string transitionUserID = this.nsu;
                 int version = -1;
                 decimal totalServiceUnits = this.nsl;
-                global::w.e.a(nextItemSerialNumberInTransition, transitionUserID, version, (string)kk.akwa(), (string)kk.akwb(), (string)kk.afnk(), "", "", totalServiceUnits);
+                global::w.e.UpdateVitaCR_VFile_PetInf(nextItemSerialNumberInTransition, transitionUserID, version, (string)kk.akwa(), (string)kk.akwb(), (string)kk.afnk(), "", "", totalServiceUnits);
             }
             catch (System.Exception exception1)
             {

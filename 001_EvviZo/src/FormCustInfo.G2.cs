@@ -291,12 +291,8 @@ namespace EvviZo
 			this.PaymentCashLabel = new System.Windows.Forms.Label();
 			this.SalesDetailPanel = new System.Windows.Forms.Panel();
 			this.SalesHistoryPanel = new System.Windows.Forms.Panel();
-			this.DockingTab = new C1.Win.C1Command.C1DockingTab();
 			this.DockingTabPage1 = new C1.Win.C1Command.C1DockingTabPage();
 			this.DockingTabPage3 = new C1.Win.C1Command.C1DockingTabPage();
-			this.TitleLabel = new System.Windows.Forms.Label();
-			this.MainPanel = new System.Windows.Forms.Panel();
-			this.HospButton = new System.Windows.Forms.Button();
 			this.Label1Caption = new System.Windows.Forms.Label();
 			this.VisitorStatusLabel = new System.Windows.Forms.Label();
 			this.ColorBlock100000Label = new System.Windows.Forms.Label();
@@ -304,30 +300,20 @@ namespace EvviZo
 			this.ColorBlock1000Label = new System.Windows.Forms.Label();
 			this.ColorBlock100Label = new System.Windows.Forms.Label();
 			this.ColorBlock10Label = new System.Windows.Forms.Label();
-			this.SearchLeftTabButton = new System.Windows.Forms.Button();
-			this.StatusGroupBox = new System.Windows.Forms.GroupBox();
 			this.Label2Caption = new System.Windows.Forms.Label();
 			this.StatusPanel = new PanelEx();
-			this.TabooPanel = new PanelEx();
 			this.TabooLabel = new System.Windows.Forms.Label();
 			this.ExtraPanel1 = new PanelEx();
 			this.ExtraLabel5Caption = new LabelEx();
 			this.PaymentTotalLabel = new System.Windows.Forms.Label();
 			this.ExtraPanel3 = new PanelEx();
-			this.CustCountLabel = new System.Windows.Forms.Label();
 			this.PetCountLabel = new System.Windows.Forms.Label();
-			this.CarestreamButton = new System.Windows.Forms.Button();
 			this.NoneAlivePetLabel = new System.Windows.Forms.Label();
-			this.WarnNoneCustNoLabel = new System.Windows.Forms.Label();
 			this.DockingTabPage2 = new C1.Win.C1Command.C1DockingTabPage();
 			this.SpecGrid = new C1.Win.C1FlexGrid.C1FlexGrid();
 			this.SpecAllRadio = new System.Windows.Forms.RadioButton();
 			this.SpecPetSelectedRadio = new System.Windows.Forms.RadioButton();
 			this.AccountPanel = new System.Windows.Forms.Panel();
-			this.CustBottomButton = new System.Windows.Forms.Button();
-			this.CustNextButton = new System.Windows.Forms.Button();
-			this.CustPrevButton = new System.Windows.Forms.Button();
-			this.CustTopButton = new System.Windows.Forms.Button();
 			this.InfoProductAccountLabel = new System.Windows.Forms.Label();
 			this.InfoProductSalesHistoryLabel = new System.Windows.Forms.Label();
 			this.DmyAccountButton = new System.Windows.Forms.Button();
@@ -335,11 +321,8 @@ namespace EvviZo
 			this.TitleTabooLabel = new System.Windows.Forms.Label();
 			this.TabooInfoLabel = new System.Windows.Forms.Label();
 			this.PetListGrid = new C1.Win.C1FlexGrid.C1FlexGrid();
-			this.RewriteCardButton = new System.Windows.Forms.Button();
 			this.PointButton = new System.Windows.Forms.Button();
-			this.ErrorLabel = new System.Windows.Forms.Label();
 			this.ExtraLabel4Caption = new LabelEx();
-			this.DummyButton = new System.Windows.Forms.Button();
 			this.ReprintSpecButton = new System.Windows.Forms.Button();
 			this.ExtraLabel10Caption = new LabelEx();
 			this.ExtraLabel9Caption = new LabelEx();
@@ -354,8 +337,6 @@ namespace EvviZo
 			this.InsNoLabelCtrl = new LabelEx();
 			this.Label64CaptionCtrl = new System.Windows.Forms.Label();
 			this.InsNameLabelCtrl = new LabelEx();
-			this.PetListPanelCtrl = new PanelEx();
-			this.CustDataPanelCtrl = new PanelEx();
 			this.AddressPanelCtrl = new PanelEx();
 			this.Address2LabelCtrl = new System.Windows.Forms.Label();
 			this.Address1LabelCtrl = new System.Windows.Forms.Label();
@@ -400,14 +381,8 @@ namespace EvviZo
 			this.DispDeadCheckBoxCtrl = new System.Windows.Forms.CheckBox();
 			this.CustRegistTimerCtrl = new System.Windows.Forms.Timer(this.nck);
 			this.PetAddTimerCtrl = new System.Windows.Forms.Timer(this.nck);
-			this.DelFaceImageButtonCtrl = new System.Windows.Forms.Button();
 			this.FaceImageNextButtonCtrl = new System.Windows.Forms.Button();
 			this.FaceImagePrevButtonCtrl = new System.Windows.Forms.Button();
-			this.FaceImagePanelCtrl = new System.Windows.Forms.Panel();
-			this.ShootDateLabelCtrl = new System.Windows.Forms.Label();
-			this.RegistDateLabelCtrl = new System.Windows.Forms.Label();
-			this.SearchButtonCtrl = new System.Windows.Forms.Button();
-			this.SearchTextBoxCtrl = new System.Windows.Forms.TextBox();
 			this.CustomerNoTextBoxCtrl = new System.Windows.Forms.TextBox();
 			this.HospLabelCtrl = new System.Windows.Forms.Label();
 			this.NyoResultLabelCtrl = new LabelEx();
@@ -431,28 +406,48 @@ namespace EvviZo
 			this.BenResultLabelCtrl = new LabelEx();
 			this.BenDateLabelCtrl = new LabelEx();
 			this.BenCapLabelCtrl = new LabelEx();
-			this.ReserveRegisterButtonCtrl = new System.Windows.Forms.Button();
 			this.SalesHistoryPetAllRadioCtrl = new System.Windows.Forms.RadioButton();
 			this.SalesHistoryPetSelectedRadioCtrl = new System.Windows.Forms.RadioButton();
 			this.SalesDetailGridCtrl = new C1.Win.C1FlexGrid.C1FlexGrid();
 			this.SalesGridCtrl = new C1.Win.C1FlexGrid.C1FlexGrid();
 			this.CopySpecDetailButtonCtrl = new System.Windows.Forms.Button();
 			this.Label5CaptionCtrl = new System.Windows.Forms.Label();
+			this.TitleLabel = new System.Windows.Forms.Label();
+			this.SearchTextBoxCtrl = new System.Windows.Forms.TextBox();
+			this.SearchButtonCtrl = new System.Windows.Forms.Button();
+			this.SearchLeftTabButton = new System.Windows.Forms.Button();
+			this.CustTopButton = new System.Windows.Forms.Button();
+			this.CustPrevButton = new System.Windows.Forms.Button();
+			this.CustNextButton = new System.Windows.Forms.Button();
+			this.CustBottomButton = new System.Windows.Forms.Button();
+			this.CustCountLabel = new System.Windows.Forms.Label();
+			this.WarnNoneCustNoLabel = new System.Windows.Forms.Label();
+			this.ErrorLabel = new System.Windows.Forms.Label();
+			this.HospButton = new System.Windows.Forms.Button();
+			this.ReserveRegisterButtonCtrl = new System.Windows.Forms.Button();
+			this.RewriteCardButton = new System.Windows.Forms.Button();
+			this.CarestreamButton = new System.Windows.Forms.Button();
+			this.DummyButton = new System.Windows.Forms.Button();
+			this.CustDataPanelCtrl = new PanelEx();
+			this.FaceImagePanelCtrl = new System.Windows.Forms.Panel();
+			this.DelFaceImageButtonCtrl = new System.Windows.Forms.Button();
+			this.ShootDateLabelCtrl = new System.Windows.Forms.Label();
+			this.RegistDateLabelCtrl = new System.Windows.Forms.Label();
+			this.MainPanel = new System.Windows.Forms.Panel();
+			this.PetListPanelCtrl = new PanelEx();
+			this.DockingTab = new C1.Win.C1Command.C1DockingTab();
+			this.StatusGroupBox = new System.Windows.Forms.GroupBox();
+			this.TabooPanel = new PanelEx();
 			this.ExtraPanel2.SuspendLayout();
 			this.ExtraPanel7.SuspendLayout();
 			this.ExtraPanel8.SuspendLayout();
 			this.ExtraPanel6.SuspendLayout();
 			this.SalesDetailPanel.SuspendLayout();
 			this.SalesHistoryPanel.SuspendLayout();
-			this.MainPanel.SuspendLayout();
-			this.StatusGroupBox.SuspendLayout();
 			this.StatusPanel.SuspendLayout();
-			this.TabooPanel.SuspendLayout();
 			this.ExtraPanel1.SuspendLayout();
 			this.ExtraPanel3.SuspendLayout();
 			this.AccountPanel.SuspendLayout();
-			this.PetListPanel.SuspendLayout();
-			this.CustDataPanel.SuspendLayout();
 			this.AddressPanel.SuspendLayout();
 			this.CustNamePanel.SuspendLayout();
 			this.CustMemoPanel.SuspendLayout();
@@ -460,7 +455,12 @@ namespace EvviZo
 			this.LastVisitPanel.SuspendLayout();
 			this.AccrualsPanel.SuspendLayout();
 			this.UserDate1Panel.SuspendLayout();
+			this.CustDataPanel.SuspendLayout();
 			this.FaceImagePanel.SuspendLayout();
+			this.MainPanel.SuspendLayout();
+			this.PetListPanel.SuspendLayout();
+			this.StatusGroupBox.SuspendLayout();
+			this.TabooPanel.SuspendLayout();
 			this.SuspendLayout();
 			//
 			// Label4Caption
@@ -497,7 +497,7 @@ namespace EvviZo
 			//
 			// LabelEx2Caption
 			//
-			this.LabelEx2Caption.Location = new System.Drawing.Point(6, 40);
+			this.LabelEx2Caption.Location = new System.Drawing.Point(6, 35);
 			this.LabelEx2Caption.Size = new System.Drawing.Size(120, 23);
 			this.LabelEx2Caption.Name = "LabelEx2Caption";
 			this.LabelEx2Caption.Text = "";
@@ -505,7 +505,7 @@ namespace EvviZo
 			//
 			// Diagnosis2Label
 			//
-			this.Diagnosis2Label.Location = new System.Drawing.Point(132, 40);
+			this.Diagnosis2Label.Location = new System.Drawing.Point(132, 35);
 			this.Diagnosis2Label.Size = new System.Drawing.Size(120, 23);
 			this.Diagnosis2Label.Name = "Diagnosis2Label";
 			this.Diagnosis2Label.Text = "";
@@ -513,7 +513,7 @@ namespace EvviZo
 			//
 			// LabelEx21Caption
 			//
-			this.LabelEx21Caption.Location = new System.Drawing.Point(258, 40);
+			this.LabelEx21Caption.Location = new System.Drawing.Point(258, 35);
 			this.LabelEx21Caption.Size = new System.Drawing.Size(120, 23);
 			this.LabelEx21Caption.Name = "LabelEx21Caption";
 			this.LabelEx21Caption.Text = "";
@@ -521,7 +521,7 @@ namespace EvviZo
 			//
 			// LabelEx14Caption
 			//
-			this.LabelEx14Caption.Location = new System.Drawing.Point(384, 40);
+			this.LabelEx14Caption.Location = new System.Drawing.Point(384, 35);
 			this.LabelEx14Caption.Size = new System.Drawing.Size(120, 23);
 			this.LabelEx14Caption.Name = "LabelEx14Caption";
 			this.LabelEx14Caption.Text = "";
@@ -529,7 +529,7 @@ namespace EvviZo
 			//
 			// CashierLabel
 			//
-			this.CashierLabel.Location = new System.Drawing.Point(6, 74);
+			this.CashierLabel.Location = new System.Drawing.Point(6, 6);
 			this.CashierLabel.Size = new System.Drawing.Size(120, 23);
 			this.CashierLabel.Name = "CashierLabel";
 			this.CashierLabel.Text = "";
@@ -537,7 +537,7 @@ namespace EvviZo
 			//
 			// ApprovalNoRateLabel
 			//
-			this.ApprovalNoRateLabel.Location = new System.Drawing.Point(132, 74);
+			this.ApprovalNoRateLabel.Location = new System.Drawing.Point(132, 6);
 			this.ApprovalNoRateLabel.Size = new System.Drawing.Size(120, 23);
 			this.ApprovalNoRateLabel.Name = "ApprovalNoRateLabel";
 			this.ApprovalNoRateLabel.Text = "";
@@ -545,19 +545,16 @@ namespace EvviZo
 			//
 			// ExtraPanel2
 			//
-			this.ExtraPanel2.Controls.Add(this.ExtraLabel8Caption);
-			this.ExtraPanel2.Controls.Add(this.ExtraLabel5Caption);
-			this.ExtraPanel2.Controls.Add(this.ExtraLabel4Caption);
-			this.ExtraPanel2.Controls.Add(this.ExtraLabel10Caption);
-			this.ExtraPanel2.Controls.Add(this.ExtraLabel9Caption);
+			this.ExtraPanel2.Controls.Add(this.CashierLabel);
+			this.ExtraPanel2.Controls.Add(this.ApprovalNoRateLabel);
 			this.ExtraPanel2.Location = new System.Drawing.Point(6, 6);
-			this.ExtraPanel2.Size = new System.Drawing.Size(300, 160);
+			this.ExtraPanel2.Size = new System.Drawing.Size(264, 41);
 			this.ExtraPanel2.Name = "ExtraPanel2";
 			this.ExtraPanel2.TabIndex = 10;
 			//
 			// PaymentInsLabel
 			//
-			this.PaymentInsLabel.Location = new System.Drawing.Point(258, 74);
+			this.PaymentInsLabel.Location = new System.Drawing.Point(6, 6);
 			this.PaymentInsLabel.Size = new System.Drawing.Size(120, 23);
 			this.PaymentInsLabel.Name = "PaymentInsLabel";
 			this.PaymentInsLabel.Text = "";
@@ -565,7 +562,7 @@ namespace EvviZo
 			//
 			// CardCorpLabel
 			//
-			this.CardCorpLabel.Location = new System.Drawing.Point(384, 74);
+			this.CardCorpLabel.Location = new System.Drawing.Point(6, 6);
 			this.CardCorpLabel.Size = new System.Drawing.Size(120, 23);
 			this.CardCorpLabel.Name = "CardCorpLabel";
 			this.CardCorpLabel.Text = "";
@@ -573,14 +570,17 @@ namespace EvviZo
 			//
 			// ExtraPanel7
 			//
-			this.ExtraPanel7.Location = new System.Drawing.Point(316, 6);
-			this.ExtraPanel7.Size = new System.Drawing.Size(300, 160);
+			this.ExtraPanel7.Controls.Add(this.CardCorpLabel);
+			this.ExtraPanel7.Controls.Add(this.CapCardLabel);
+			this.ExtraPanel7.Controls.Add(this.PaymentCardLabel);
+			this.ExtraPanel7.Location = new System.Drawing.Point(6, 53);
+			this.ExtraPanel7.Size = new System.Drawing.Size(390, 41);
 			this.ExtraPanel7.Name = "ExtraPanel7";
 			this.ExtraPanel7.TabIndex = 13;
 			//
 			// CapCardLabel
 			//
-			this.CapCardLabel.Location = new System.Drawing.Point(6, 108);
+			this.CapCardLabel.Location = new System.Drawing.Point(132, 6);
 			this.CapCardLabel.Size = new System.Drawing.Size(120, 23);
 			this.CapCardLabel.Name = "CapCardLabel";
 			this.CapCardLabel.Text = "";
@@ -588,7 +588,7 @@ namespace EvviZo
 			//
 			// PaymentCardLabel
 			//
-			this.PaymentCardLabel.Location = new System.Drawing.Point(132, 108);
+			this.PaymentCardLabel.Location = new System.Drawing.Point(258, 6);
 			this.PaymentCardLabel.Size = new System.Drawing.Size(120, 23);
 			this.PaymentCardLabel.Name = "PaymentCardLabel";
 			this.PaymentCardLabel.Text = "";
@@ -596,14 +596,18 @@ namespace EvviZo
 			//
 			// ExtraPanel8
 			//
-			this.ExtraPanel8.Location = new System.Drawing.Point(626, 6);
-			this.ExtraPanel8.Size = new System.Drawing.Size(300, 160);
+			this.ExtraPanel8.Controls.Add(this.TitleUnpaidLabel);
+			this.ExtraPanel8.Controls.Add(this.PaymentUnpaidLabel);
+			this.ExtraPanel8.Controls.Add(this.ExtraLabel10Caption);
+			this.ExtraPanel8.Controls.Add(this.ExtraLabel9Caption);
+			this.ExtraPanel8.Location = new System.Drawing.Point(6, 100);
+			this.ExtraPanel8.Size = new System.Drawing.Size(516, 41);
 			this.ExtraPanel8.Name = "ExtraPanel8";
 			this.ExtraPanel8.TabIndex = 16;
 			//
 			// TitleUnpaidLabel
 			//
-			this.TitleUnpaidLabel.Location = new System.Drawing.Point(258, 108);
+			this.TitleUnpaidLabel.Location = new System.Drawing.Point(6, 6);
 			this.TitleUnpaidLabel.Size = new System.Drawing.Size(120, 23);
 			this.TitleUnpaidLabel.Name = "TitleUnpaidLabel";
 			this.TitleUnpaidLabel.Text = "";
@@ -611,7 +615,7 @@ namespace EvviZo
 			//
 			// PaymentUnpaidLabel
 			//
-			this.PaymentUnpaidLabel.Location = new System.Drawing.Point(384, 108);
+			this.PaymentUnpaidLabel.Location = new System.Drawing.Point(132, 6);
 			this.PaymentUnpaidLabel.Size = new System.Drawing.Size(120, 23);
 			this.PaymentUnpaidLabel.Name = "PaymentUnpaidLabel";
 			this.PaymentUnpaidLabel.Text = "";
@@ -619,14 +623,16 @@ namespace EvviZo
 			//
 			// ExtraPanel6
 			//
-			this.ExtraPanel6.Location = new System.Drawing.Point(936, 6);
-			this.ExtraPanel6.Size = new System.Drawing.Size(300, 160);
+			this.ExtraPanel6.Controls.Add(this.PaymentInsLabel);
+			this.ExtraPanel6.Controls.Add(this.ExtraLabel8Caption);
+			this.ExtraPanel6.Location = new System.Drawing.Point(6, 147);
+			this.ExtraPanel6.Size = new System.Drawing.Size(264, 41);
 			this.ExtraPanel6.Name = "ExtraPanel6";
 			this.ExtraPanel6.TabIndex = 19;
 			//
 			// ExtraLabel8Caption
 			//
-			this.ExtraLabel8Caption.Location = new System.Drawing.Point(6, 6);
+			this.ExtraLabel8Caption.Location = new System.Drawing.Point(132, 6);
 			this.ExtraLabel8Caption.Size = new System.Drawing.Size(120, 23);
 			this.ExtraLabel8Caption.Name = "ExtraLabel8Caption";
 			this.ExtraLabel8Caption.Text = "";
@@ -634,7 +640,7 @@ namespace EvviZo
 			//
 			// PaymentCashLabel
 			//
-			this.PaymentCashLabel.Location = new System.Drawing.Point(6, 142);
+			this.PaymentCashLabel.Location = new System.Drawing.Point(6, 6);
 			this.PaymentCashLabel.Size = new System.Drawing.Size(120, 23);
 			this.PaymentCashLabel.Name = "PaymentCashLabel";
 			this.PaymentCashLabel.Text = "";
@@ -644,29 +650,21 @@ namespace EvviZo
 			//
 			this.SalesDetailPanel.Controls.Add(this.SalesDetailGrid);
 			this.SalesDetailPanel.Location = new System.Drawing.Point(6, 6);
-			this.SalesDetailPanel.Size = new System.Drawing.Size(300, 160);
+			this.SalesDetailPanel.Size = new System.Drawing.Size(418, 218);
 			this.SalesDetailPanel.Name = "SalesDetailPanel";
 			this.SalesDetailPanel.TabIndex = 22;
 			//
 			// SalesHistoryPanel
 			//
+			this.SalesHistoryPanel.Controls.Add(this.InfoProductSalesHistoryLabel);
+			this.SalesHistoryPanel.Controls.Add(this.DmySalesHistoryButton);
 			this.SalesHistoryPanel.Controls.Add(this.SalesHistoryPetAllRadio);
 			this.SalesHistoryPanel.Controls.Add(this.SalesHistoryPetSelectedRadio);
 			this.SalesHistoryPanel.Controls.Add(this.SalesGrid);
-			this.SalesHistoryPanel.Location = new System.Drawing.Point(316, 6);
-			this.SalesHistoryPanel.Size = new System.Drawing.Size(300, 160);
+			this.SalesHistoryPanel.Location = new System.Drawing.Point(6, 230);
+			this.SalesHistoryPanel.Size = new System.Drawing.Size(496, 254);
 			this.SalesHistoryPanel.Name = "SalesHistoryPanel";
 			this.SalesHistoryPanel.TabIndex = 23;
-			//
-			// DockingTab
-			//
-			this.DockingTab.Controls.Add(this.DockingTabPage1);
-			this.DockingTab.Controls.Add(this.DockingTabPage3);
-			this.DockingTab.Controls.Add(this.DockingTabPage2);
-			this.DockingTab.Location = new System.Drawing.Point(316, 142);
-			this.DockingTab.Size = new System.Drawing.Size(600, 300);
-			this.DockingTab.Name = "DockingTab";
-			this.DockingTab.TabIndex = 24;
 			//
 			// DockingTabPage1
 			//
@@ -686,127 +684,82 @@ namespace EvviZo
 			this.DockingTabPage3.Name = "DockingTabPage3";
 			this.DockingTabPage3.Text = "支払";
 			//
-			// TitleLabel
-			//
-			this.TitleLabel.Location = new System.Drawing.Point(258, 142);
-			this.TitleLabel.Size = new System.Drawing.Size(120, 23);
-			this.TitleLabel.Name = "TitleLabel";
-			this.TitleLabel.Text = "";
-			this.TitleLabel.TabIndex = 25;
-			//
-			// MainPanel
-			//
-			this.MainPanel.Location = new System.Drawing.Point(936, 142);
-			this.MainPanel.Size = new System.Drawing.Size(300, 160);
-			this.MainPanel.Name = "MainPanel";
-			this.MainPanel.TabIndex = 26;
-			//
-			// HospButton
-			//
-			this.HospButton.Location = new System.Drawing.Point(6, 176);
-			this.HospButton.Size = new System.Drawing.Size(100, 30);
-			this.HospButton.Name = "HospButton";
-			this.HospButton.Text = "入院";
-			this.HospButton.UseVisualStyleBackColor = true;
-			this.HospButton.TabIndex = 27;
-			//
 			// Label1Caption
 			//
-			this.Label1Caption.Location = new System.Drawing.Point(132, 176);
+			this.Label1Caption.Location = new System.Drawing.Point(6, 6);
 			this.Label1Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label1Caption.Name = "Label1Caption";
 			this.Label1Caption.Text = "";
-			this.Label1Caption.TabIndex = 28;
+			this.Label1Caption.TabIndex = 24;
 			//
 			// VisitorStatusLabel
 			//
-			this.VisitorStatusLabel.Location = new System.Drawing.Point(258, 176);
+			this.VisitorStatusLabel.Location = new System.Drawing.Point(6, 6);
 			this.VisitorStatusLabel.Size = new System.Drawing.Size(120, 23);
 			this.VisitorStatusLabel.Name = "VisitorStatusLabel";
 			this.VisitorStatusLabel.Text = "";
-			this.VisitorStatusLabel.TabIndex = 29;
+			this.VisitorStatusLabel.TabIndex = 25;
 			//
 			// ColorBlock100000Label
 			//
-			this.ColorBlock100000Label.Location = new System.Drawing.Point(384, 176);
+			this.ColorBlock100000Label.Location = new System.Drawing.Point(132, 6);
 			this.ColorBlock100000Label.Size = new System.Drawing.Size(120, 23);
 			this.ColorBlock100000Label.Name = "ColorBlock100000Label";
 			this.ColorBlock100000Label.Text = "";
-			this.ColorBlock100000Label.TabIndex = 30;
+			this.ColorBlock100000Label.TabIndex = 26;
 			//
 			// ColorBlock10000Label
 			//
-			this.ColorBlock10000Label.Location = new System.Drawing.Point(6, 210);
+			this.ColorBlock10000Label.Location = new System.Drawing.Point(258, 6);
 			this.ColorBlock10000Label.Size = new System.Drawing.Size(120, 23);
 			this.ColorBlock10000Label.Name = "ColorBlock10000Label";
 			this.ColorBlock10000Label.Text = "";
-			this.ColorBlock10000Label.TabIndex = 31;
+			this.ColorBlock10000Label.TabIndex = 27;
 			//
 			// ColorBlock1000Label
 			//
-			this.ColorBlock1000Label.Location = new System.Drawing.Point(132, 210);
+			this.ColorBlock1000Label.Location = new System.Drawing.Point(384, 6);
 			this.ColorBlock1000Label.Size = new System.Drawing.Size(120, 23);
 			this.ColorBlock1000Label.Name = "ColorBlock1000Label";
 			this.ColorBlock1000Label.Text = "";
-			this.ColorBlock1000Label.TabIndex = 32;
+			this.ColorBlock1000Label.TabIndex = 28;
 			//
 			// ColorBlock100Label
 			//
-			this.ColorBlock100Label.Location = new System.Drawing.Point(258, 210);
+			this.ColorBlock100Label.Location = new System.Drawing.Point(6, 35);
 			this.ColorBlock100Label.Size = new System.Drawing.Size(120, 23);
 			this.ColorBlock100Label.Name = "ColorBlock100Label";
 			this.ColorBlock100Label.Text = "";
-			this.ColorBlock100Label.TabIndex = 33;
+			this.ColorBlock100Label.TabIndex = 29;
 			//
 			// ColorBlock10Label
 			//
-			this.ColorBlock10Label.Location = new System.Drawing.Point(384, 210);
+			this.ColorBlock10Label.Location = new System.Drawing.Point(132, 35);
 			this.ColorBlock10Label.Size = new System.Drawing.Size(120, 23);
 			this.ColorBlock10Label.Name = "ColorBlock10Label";
 			this.ColorBlock10Label.Text = "";
-			this.ColorBlock10Label.TabIndex = 34;
-			//
-			// SearchLeftTabButton
-			//
-			this.SearchLeftTabButton.Location = new System.Drawing.Point(6, 244);
-			this.SearchLeftTabButton.Size = new System.Drawing.Size(100, 30);
-			this.SearchLeftTabButton.Name = "SearchLeftTabButton";
-			this.SearchLeftTabButton.Text = "検索";
-			this.SearchLeftTabButton.UseVisualStyleBackColor = true;
-			this.SearchLeftTabButton.TabIndex = 35;
-			//
-			// StatusGroupBox
-			//
-			this.StatusGroupBox.Controls.Add(this.StatusPanel);
-			this.StatusGroupBox.Location = new System.Drawing.Point(316, 244);
-			this.StatusGroupBox.Size = new System.Drawing.Size(300, 160);
-			this.StatusGroupBox.Name = "StatusGroupBox";
-			this.StatusGroupBox.Text = "状態";
-			this.StatusGroupBox.TabIndex = 36;
+			this.ColorBlock10Label.TabIndex = 30;
 			//
 			// Label2Caption
 			//
-			this.Label2Caption.Location = new System.Drawing.Point(258, 244);
+			this.Label2Caption.Location = new System.Drawing.Point(132, 6);
 			this.Label2Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label2Caption.Name = "Label2Caption";
 			this.Label2Caption.Text = "";
-			this.Label2Caption.TabIndex = 37;
+			this.Label2Caption.TabIndex = 31;
 			//
 			// StatusPanel
 			//
-			this.StatusPanel.Location = new System.Drawing.Point(6, 6);
-			this.StatusPanel.Size = new System.Drawing.Size(300, 160);
+			this.StatusPanel.Controls.Add(this.VisitorStatusLabel);
+			this.StatusPanel.Controls.Add(this.ColorBlock100000Label);
+			this.StatusPanel.Controls.Add(this.ColorBlock10000Label);
+			this.StatusPanel.Controls.Add(this.ColorBlock1000Label);
+			this.StatusPanel.Controls.Add(this.ColorBlock100Label);
+			this.StatusPanel.Controls.Add(this.ColorBlock10Label);
+			this.StatusPanel.Location = new System.Drawing.Point(6, 35);
+			this.StatusPanel.Size = new System.Drawing.Size(516, 70);
 			this.StatusPanel.Name = "StatusPanel";
-			this.StatusPanel.TabIndex = 38;
-			//
-			// TabooPanel
-			//
-			this.TabooPanel.Controls.Add(this.TabooLabel);
-			this.TabooPanel.Controls.Add(this.TabooInfoLabel);
-			this.TabooPanel.Location = new System.Drawing.Point(936, 244);
-			this.TabooPanel.Size = new System.Drawing.Size(300, 160);
-			this.TabooPanel.Name = "TabooPanel";
-			this.TabooPanel.TabIndex = 39;
+			this.StatusPanel.TabIndex = 32;
 			//
 			// TabooLabel
 			//
@@ -814,78 +767,57 @@ namespace EvviZo
 			this.TabooLabel.Size = new System.Drawing.Size(120, 23);
 			this.TabooLabel.Name = "TabooLabel";
 			this.TabooLabel.Text = "";
-			this.TabooLabel.TabIndex = 40;
+			this.TabooLabel.TabIndex = 33;
 			//
 			// ExtraPanel1
 			//
-			this.ExtraPanel1.Location = new System.Drawing.Point(6, 40);
-			this.ExtraPanel1.Size = new System.Drawing.Size(300, 160);
+			this.ExtraPanel1.Controls.Add(this.ExtraLabel5Caption);
+			this.ExtraPanel1.Controls.Add(this.PaymentTotalLabel);
+			this.ExtraPanel1.Location = new System.Drawing.Point(276, 147);
+			this.ExtraPanel1.Size = new System.Drawing.Size(264, 41);
 			this.ExtraPanel1.Name = "ExtraPanel1";
-			this.ExtraPanel1.TabIndex = 41;
+			this.ExtraPanel1.TabIndex = 34;
 			//
 			// ExtraLabel5Caption
 			//
-			this.ExtraLabel5Caption.Location = new System.Drawing.Point(132, 6);
+			this.ExtraLabel5Caption.Location = new System.Drawing.Point(6, 6);
 			this.ExtraLabel5Caption.Size = new System.Drawing.Size(120, 23);
 			this.ExtraLabel5Caption.Name = "ExtraLabel5Caption";
 			this.ExtraLabel5Caption.Text = "";
-			this.ExtraLabel5Caption.TabIndex = 42;
+			this.ExtraLabel5Caption.TabIndex = 35;
 			//
 			// PaymentTotalLabel
 			//
-			this.PaymentTotalLabel.Location = new System.Drawing.Point(6, 278);
+			this.PaymentTotalLabel.Location = new System.Drawing.Point(132, 6);
 			this.PaymentTotalLabel.Size = new System.Drawing.Size(120, 23);
 			this.PaymentTotalLabel.Name = "PaymentTotalLabel";
 			this.PaymentTotalLabel.Text = "";
-			this.PaymentTotalLabel.TabIndex = 43;
+			this.PaymentTotalLabel.TabIndex = 36;
 			//
 			// ExtraPanel3
 			//
-			this.ExtraPanel3.Location = new System.Drawing.Point(316, 40);
-			this.ExtraPanel3.Size = new System.Drawing.Size(300, 160);
+			this.ExtraPanel3.Controls.Add(this.PaymentCashLabel);
+			this.ExtraPanel3.Controls.Add(this.ExtraLabel4Caption);
+			this.ExtraPanel3.Location = new System.Drawing.Point(6, 194);
+			this.ExtraPanel3.Size = new System.Drawing.Size(264, 41);
 			this.ExtraPanel3.Name = "ExtraPanel3";
-			this.ExtraPanel3.TabIndex = 44;
-			//
-			// CustCountLabel
-			//
-			this.CustCountLabel.Location = new System.Drawing.Point(132, 278);
-			this.CustCountLabel.Size = new System.Drawing.Size(120, 23);
-			this.CustCountLabel.Name = "CustCountLabel";
-			this.CustCountLabel.Text = "";
-			this.CustCountLabel.TabIndex = 45;
+			this.ExtraPanel3.TabIndex = 37;
 			//
 			// PetCountLabel
 			//
-			this.PetCountLabel.Location = new System.Drawing.Point(258, 278);
+			this.PetCountLabel.Location = new System.Drawing.Point(6, 6);
 			this.PetCountLabel.Size = new System.Drawing.Size(120, 23);
 			this.PetCountLabel.Name = "PetCountLabel";
 			this.PetCountLabel.Text = "";
-			this.PetCountLabel.TabIndex = 46;
-			//
-			// CarestreamButton
-			//
-			this.CarestreamButton.Location = new System.Drawing.Point(324, 278);
-			this.CarestreamButton.Size = new System.Drawing.Size(100, 30);
-			this.CarestreamButton.Name = "CarestreamButton";
-			this.CarestreamButton.Text = "画像";
-			this.CarestreamButton.UseVisualStyleBackColor = true;
-			this.CarestreamButton.TabIndex = 47;
+			this.PetCountLabel.TabIndex = 38;
 			//
 			// NoneAlivePetLabel
 			//
-			this.NoneAlivePetLabel.Location = new System.Drawing.Point(6, 312);
+			this.NoneAlivePetLabel.Location = new System.Drawing.Point(132, 6);
 			this.NoneAlivePetLabel.Size = new System.Drawing.Size(120, 23);
 			this.NoneAlivePetLabel.Name = "NoneAlivePetLabel";
 			this.NoneAlivePetLabel.Text = "";
-			this.NoneAlivePetLabel.TabIndex = 48;
-			//
-			// WarnNoneCustNoLabel
-			//
-			this.WarnNoneCustNoLabel.Location = new System.Drawing.Point(132, 312);
-			this.WarnNoneCustNoLabel.Size = new System.Drawing.Size(120, 23);
-			this.WarnNoneCustNoLabel.Name = "WarnNoneCustNoLabel";
-			this.WarnNoneCustNoLabel.Text = "";
-			this.WarnNoneCustNoLabel.TabIndex = 49;
+			this.NoneAlivePetLabel.TabIndex = 39;
 			//
 			// DockingTabPage2
 			//
@@ -898,316 +830,238 @@ namespace EvviZo
 			this.SpecGrid.Location = new System.Drawing.Point(6, 6);
 			this.SpecGrid.Size = new System.Drawing.Size(400, 200);
 			this.SpecGrid.Name = "SpecGrid";
-			this.SpecGrid.TabIndex = 50;
+			this.SpecGrid.TabIndex = 40;
 			//
 			// SpecAllRadio
 			//
-			this.SpecAllRadio.Location = new System.Drawing.Point(132, 6);
+			this.SpecAllRadio.Location = new System.Drawing.Point(412, 6);
 			this.SpecAllRadio.Size = new System.Drawing.Size(120, 23);
 			this.SpecAllRadio.Name = "SpecAllRadio";
 			this.SpecAllRadio.Text = "全て";
 			this.SpecAllRadio.UseVisualStyleBackColor = true;
-			this.SpecAllRadio.TabIndex = 51;
+			this.SpecAllRadio.TabIndex = 41;
 			//
 			// SpecPetSelectedRadio
 			//
-			this.SpecPetSelectedRadio.Location = new System.Drawing.Point(258, 6);
+			this.SpecPetSelectedRadio.Location = new System.Drawing.Point(6, 212);
 			this.SpecPetSelectedRadio.Size = new System.Drawing.Size(120, 23);
 			this.SpecPetSelectedRadio.Name = "SpecPetSelectedRadio";
 			this.SpecPetSelectedRadio.Text = "選択中のペット";
 			this.SpecPetSelectedRadio.UseVisualStyleBackColor = true;
-			this.SpecPetSelectedRadio.TabIndex = 52;
+			this.SpecPetSelectedRadio.TabIndex = 42;
 			//
 			// AccountPanel
 			//
 			this.AccountPanel.Controls.Add(this.SpecGrid);
 			this.AccountPanel.Controls.Add(this.SpecAllRadio);
 			this.AccountPanel.Controls.Add(this.SpecPetSelectedRadio);
+			this.AccountPanel.Controls.Add(this.InfoProductAccountLabel);
+			this.AccountPanel.Controls.Add(this.DmyAccountButton);
+			this.AccountPanel.Controls.Add(this.ReprintSpecButton);
+			this.AccountPanel.Controls.Add(this.EditCashCreditCardButton);
+			this.AccountPanel.Controls.Add(this.CopySpecDetailButton);
 			this.AccountPanel.Location = new System.Drawing.Point(6, 6);
-			this.AccountPanel.Size = new System.Drawing.Size(300, 160);
+			this.AccountPanel.Size = new System.Drawing.Size(582, 290);
 			this.AccountPanel.Name = "AccountPanel";
-			this.AccountPanel.TabIndex = 53;
-			//
-			// CustBottomButton
-			//
-			this.CustBottomButton.Location = new System.Drawing.Point(218, 312);
-			this.CustBottomButton.Size = new System.Drawing.Size(100, 30);
-			this.CustBottomButton.Name = "CustBottomButton";
-			this.CustBottomButton.Text = "▶|";
-			this.CustBottomButton.UseVisualStyleBackColor = true;
-			this.CustBottomButton.TabIndex = 54;
-			//
-			// CustNextButton
-			//
-			this.CustNextButton.Location = new System.Drawing.Point(324, 312);
-			this.CustNextButton.Size = new System.Drawing.Size(100, 30);
-			this.CustNextButton.Name = "CustNextButton";
-			this.CustNextButton.Text = "▶";
-			this.CustNextButton.UseVisualStyleBackColor = true;
-			this.CustNextButton.TabIndex = 55;
-			//
-			// CustPrevButton
-			//
-			this.CustPrevButton.Location = new System.Drawing.Point(6, 346);
-			this.CustPrevButton.Size = new System.Drawing.Size(100, 30);
-			this.CustPrevButton.Name = "CustPrevButton";
-			this.CustPrevButton.Text = "◀";
-			this.CustPrevButton.UseVisualStyleBackColor = true;
-			this.CustPrevButton.TabIndex = 56;
-			//
-			// CustTopButton
-			//
-			this.CustTopButton.Location = new System.Drawing.Point(112, 346);
-			this.CustTopButton.Size = new System.Drawing.Size(100, 30);
-			this.CustTopButton.Name = "CustTopButton";
-			this.CustTopButton.Text = "|◀";
-			this.CustTopButton.UseVisualStyleBackColor = true;
-			this.CustTopButton.TabIndex = 57;
+			this.AccountPanel.TabIndex = 43;
 			//
 			// InfoProductAccountLabel
 			//
-			this.InfoProductAccountLabel.Location = new System.Drawing.Point(258, 346);
+			this.InfoProductAccountLabel.Location = new System.Drawing.Point(132, 212);
 			this.InfoProductAccountLabel.Size = new System.Drawing.Size(120, 23);
 			this.InfoProductAccountLabel.Name = "InfoProductAccountLabel";
 			this.InfoProductAccountLabel.Text = "";
-			this.InfoProductAccountLabel.TabIndex = 58;
+			this.InfoProductAccountLabel.TabIndex = 44;
 			//
 			// InfoProductSalesHistoryLabel
 			//
-			this.InfoProductSalesHistoryLabel.Location = new System.Drawing.Point(384, 346);
+			this.InfoProductSalesHistoryLabel.Location = new System.Drawing.Point(6, 6);
 			this.InfoProductSalesHistoryLabel.Size = new System.Drawing.Size(120, 23);
 			this.InfoProductSalesHistoryLabel.Name = "InfoProductSalesHistoryLabel";
 			this.InfoProductSalesHistoryLabel.Text = "";
-			this.InfoProductSalesHistoryLabel.TabIndex = 59;
+			this.InfoProductSalesHistoryLabel.TabIndex = 45;
 			//
 			// DmyAccountButton
 			//
-			this.DmyAccountButton.Location = new System.Drawing.Point(6, 380);
+			this.DmyAccountButton.Location = new System.Drawing.Point(258, 212);
 			this.DmyAccountButton.Size = new System.Drawing.Size(100, 30);
 			this.DmyAccountButton.Name = "DmyAccountButton";
 			this.DmyAccountButton.Text = "";
 			this.DmyAccountButton.UseVisualStyleBackColor = true;
-			this.DmyAccountButton.TabIndex = 60;
+			this.DmyAccountButton.TabIndex = 46;
 			//
 			// DmySalesHistoryButton
 			//
-			this.DmySalesHistoryButton.Location = new System.Drawing.Point(112, 380);
+			this.DmySalesHistoryButton.Location = new System.Drawing.Point(132, 6);
 			this.DmySalesHistoryButton.Size = new System.Drawing.Size(100, 30);
 			this.DmySalesHistoryButton.Name = "DmySalesHistoryButton";
 			this.DmySalesHistoryButton.Text = "";
 			this.DmySalesHistoryButton.UseVisualStyleBackColor = true;
-			this.DmySalesHistoryButton.TabIndex = 61;
+			this.DmySalesHistoryButton.TabIndex = 47;
 			//
 			// TitleTabooLabel
 			//
-			this.TitleTabooLabel.Location = new System.Drawing.Point(258, 380);
+			this.TitleTabooLabel.Location = new System.Drawing.Point(132, 6);
 			this.TitleTabooLabel.Size = new System.Drawing.Size(120, 23);
 			this.TitleTabooLabel.Name = "TitleTabooLabel";
 			this.TitleTabooLabel.Text = "";
-			this.TitleTabooLabel.TabIndex = 62;
+			this.TitleTabooLabel.TabIndex = 48;
 			//
 			// TabooInfoLabel
 			//
-			this.TabooInfoLabel.Location = new System.Drawing.Point(132, 6);
+			this.TabooInfoLabel.Location = new System.Drawing.Point(258, 6);
 			this.TabooInfoLabel.Size = new System.Drawing.Size(120, 23);
 			this.TabooInfoLabel.Name = "TabooInfoLabel";
 			this.TabooInfoLabel.Text = "";
-			this.TabooInfoLabel.TabIndex = 63;
+			this.TabooInfoLabel.TabIndex = 49;
 			//
 			// PetListGrid
 			//
-			this.PetListGrid.Location = new System.Drawing.Point(6, 6);
+			this.PetListGrid.Location = new System.Drawing.Point(6, 35);
 			this.PetListGrid.Size = new System.Drawing.Size(400, 200);
 			this.PetListGrid.Name = "PetListGrid";
-			this.PetListGrid.TabIndex = 64;
-			//
-			// RewriteCardButton
-			//
-			this.RewriteCardButton.Location = new System.Drawing.Point(324, 380);
-			this.RewriteCardButton.Size = new System.Drawing.Size(100, 30);
-			this.RewriteCardButton.Name = "RewriteCardButton";
-			this.RewriteCardButton.Text = "カード印刷";
-			this.RewriteCardButton.UseVisualStyleBackColor = true;
-			this.RewriteCardButton.TabIndex = 65;
+			this.PetListGrid.TabIndex = 50;
 			//
 			// PointButton
 			//
-			this.PointButton.Location = new System.Drawing.Point(6, 414);
+			this.PointButton.Location = new System.Drawing.Point(6, 6);
 			this.PointButton.Size = new System.Drawing.Size(100, 30);
 			this.PointButton.Name = "PointButton";
 			this.PointButton.Text = "ポイント";
 			this.PointButton.UseVisualStyleBackColor = true;
-			this.PointButton.TabIndex = 66;
-			//
-			// ErrorLabel
-			//
-			this.ErrorLabel.Location = new System.Drawing.Point(132, 414);
-			this.ErrorLabel.Size = new System.Drawing.Size(120, 23);
-			this.ErrorLabel.Name = "ErrorLabel";
-			this.ErrorLabel.Text = "";
-			this.ErrorLabel.TabIndex = 67;
+			this.PointButton.TabIndex = 51;
 			//
 			// ExtraLabel4Caption
 			//
-			this.ExtraLabel4Caption.Location = new System.Drawing.Point(258, 6);
+			this.ExtraLabel4Caption.Location = new System.Drawing.Point(132, 6);
 			this.ExtraLabel4Caption.Size = new System.Drawing.Size(120, 23);
 			this.ExtraLabel4Caption.Name = "ExtraLabel4Caption";
 			this.ExtraLabel4Caption.Text = "";
-			this.ExtraLabel4Caption.TabIndex = 68;
-			//
-			// DummyButton
-			//
-			this.DummyButton.Location = new System.Drawing.Point(218, 414);
-			this.DummyButton.Size = new System.Drawing.Size(100, 30);
-			this.DummyButton.Name = "DummyButton";
-			this.DummyButton.Text = "";
-			this.DummyButton.UseVisualStyleBackColor = true;
-			this.DummyButton.TabIndex = 69;
+			this.ExtraLabel4Caption.TabIndex = 52;
 			//
 			// ReprintSpecButton
 			//
-			this.ReprintSpecButton.Location = new System.Drawing.Point(324, 414);
+			this.ReprintSpecButton.Location = new System.Drawing.Point(364, 212);
 			this.ReprintSpecButton.Size = new System.Drawing.Size(100, 30);
 			this.ReprintSpecButton.Name = "ReprintSpecButton";
 			this.ReprintSpecButton.Text = "明細書再印刷";
 			this.ReprintSpecButton.UseVisualStyleBackColor = true;
-			this.ReprintSpecButton.TabIndex = 70;
+			this.ReprintSpecButton.TabIndex = 53;
 			//
 			// ExtraLabel10Caption
 			//
-			this.ExtraLabel10Caption.Location = new System.Drawing.Point(384, 6);
+			this.ExtraLabel10Caption.Location = new System.Drawing.Point(258, 6);
 			this.ExtraLabel10Caption.Size = new System.Drawing.Size(120, 23);
 			this.ExtraLabel10Caption.Name = "ExtraLabel10Caption";
 			this.ExtraLabel10Caption.Text = "";
-			this.ExtraLabel10Caption.TabIndex = 71;
+			this.ExtraLabel10Caption.TabIndex = 54;
 			//
 			// ExtraLabel9Caption
 			//
-			this.ExtraLabel9Caption.Location = new System.Drawing.Point(6, 40);
+			this.ExtraLabel9Caption.Location = new System.Drawing.Point(384, 6);
 			this.ExtraLabel9Caption.Size = new System.Drawing.Size(120, 23);
 			this.ExtraLabel9Caption.Name = "ExtraLabel9Caption";
 			this.ExtraLabel9Caption.Text = "";
-			this.ExtraLabel9Caption.TabIndex = 72;
+			this.ExtraLabel9Caption.TabIndex = 55;
 			//
 			// EditCashCreditCardButton
 			//
-			this.EditCashCreditCardButton.Location = new System.Drawing.Point(6, 448);
+			this.EditCashCreditCardButton.Location = new System.Drawing.Point(470, 212);
 			this.EditCashCreditCardButton.Size = new System.Drawing.Size(100, 30);
 			this.EditCashCreditCardButton.Name = "EditCashCreditCardButton";
 			this.EditCashCreditCardButton.Text = "支払方法変更";
 			this.EditCashCreditCardButton.UseVisualStyleBackColor = true;
-			this.EditCashCreditCardButton.TabIndex = 73;
+			this.EditCashCreditCardButton.TabIndex = 56;
 			//
 			// MailLabel
 			//
-			this.MailLabel.Location = new System.Drawing.Point(132, 448);
+			this.MailLabel.Location = new System.Drawing.Point(6, 6);
 			this.MailLabel.Size = new System.Drawing.Size(120, 23);
 			this.MailLabel.Name = "MailLabel";
 			this.MailLabel.Text = "";
-			this.MailLabel.TabIndex = 74;
+			this.MailLabel.TabIndex = 57;
 			//
 			// VacChkNextDateLabel
 			//
-			this.VacChkNextDateLabel.Location = new System.Drawing.Point(258, 448);
+			this.VacChkNextDateLabel.Location = new System.Drawing.Point(6, 64);
 			this.VacChkNextDateLabel.Size = new System.Drawing.Size(120, 23);
 			this.VacChkNextDateLabel.Name = "VacChkNextDateLabel";
 			this.VacChkNextDateLabel.Text = "";
-			this.VacChkNextDateLabel.TabIndex = 75;
+			this.VacChkNextDateLabel.TabIndex = 58;
 			//
 			// VacChkDateLabel
 			//
-			this.VacChkDateLabel.Location = new System.Drawing.Point(384, 448);
+			this.VacChkDateLabel.Location = new System.Drawing.Point(132, 64);
 			this.VacChkDateLabel.Size = new System.Drawing.Size(120, 23);
 			this.VacChkDateLabel.Name = "VacChkDateLabel";
 			this.VacChkDateLabel.Text = "";
-			this.VacChkDateLabel.TabIndex = 76;
+			this.VacChkDateLabel.TabIndex = 59;
 			//
 			// VacChkNameLabel
 			//
-			this.VacChkNameLabel.Location = new System.Drawing.Point(6, 482);
+			this.VacChkNameLabel.Location = new System.Drawing.Point(258, 64);
 			this.VacChkNameLabel.Size = new System.Drawing.Size(120, 23);
 			this.VacChkNameLabel.Name = "VacChkNameLabel";
 			this.VacChkNameLabel.Text = "";
-			this.VacChkNameLabel.TabIndex = 77;
+			this.VacChkNameLabel.TabIndex = 60;
 			//
 			// Vac1NameFrameLabel
 			//
-			this.Vac1NameFrameLabel.Location = new System.Drawing.Point(132, 482);
+			this.Vac1NameFrameLabel.Location = new System.Drawing.Point(384, 64);
 			this.Vac1NameFrameLabel.Size = new System.Drawing.Size(120, 23);
 			this.Vac1NameFrameLabel.Name = "Vac1NameFrameLabel";
 			this.Vac1NameFrameLabel.Text = "";
-			this.Vac1NameFrameLabel.TabIndex = 78;
+			this.Vac1NameFrameLabel.TabIndex = 61;
 			//
 			// Vac2NameFrameLabel
 			//
-			this.Vac2NameFrameLabel.Location = new System.Drawing.Point(258, 482);
+			this.Vac2NameFrameLabel.Location = new System.Drawing.Point(6, 93);
 			this.Vac2NameFrameLabel.Size = new System.Drawing.Size(120, 23);
 			this.Vac2NameFrameLabel.Name = "Vac2NameFrameLabel";
 			this.Vac2NameFrameLabel.Text = "";
-			this.Vac2NameFrameLabel.TabIndex = 79;
+			this.Vac2NameFrameLabel.TabIndex = 62;
 			//
 			// InsLimitDateLabel
 			//
-			this.InsLimitDateLabel.Location = new System.Drawing.Point(384, 482);
+			this.InsLimitDateLabel.Location = new System.Drawing.Point(132, 93);
 			this.InsLimitDateLabel.Size = new System.Drawing.Size(120, 23);
 			this.InsLimitDateLabel.Name = "InsLimitDateLabel";
 			this.InsLimitDateLabel.Text = "";
-			this.InsLimitDateLabel.TabIndex = 80;
+			this.InsLimitDateLabel.TabIndex = 63;
 			//
 			// InsNoLabel
 			//
-			this.InsNoLabel.Location = new System.Drawing.Point(6, 516);
+			this.InsNoLabel.Location = new System.Drawing.Point(258, 93);
 			this.InsNoLabel.Size = new System.Drawing.Size(120, 23);
 			this.InsNoLabel.Name = "InsNoLabel";
 			this.InsNoLabel.Text = "";
-			this.InsNoLabel.TabIndex = 81;
+			this.InsNoLabel.TabIndex = 64;
 			//
 			// Label64Caption
 			//
-			this.Label64Caption.Location = new System.Drawing.Point(132, 516);
+			this.Label64Caption.Location = new System.Drawing.Point(384, 93);
 			this.Label64Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label64Caption.Name = "Label64Caption";
 			this.Label64Caption.Text = "";
-			this.Label64Caption.TabIndex = 82;
+			this.Label64Caption.TabIndex = 65;
 			//
 			// InsNameLabel
 			//
-			this.InsNameLabel.Location = new System.Drawing.Point(258, 516);
+			this.InsNameLabel.Location = new System.Drawing.Point(6, 122);
 			this.InsNameLabel.Size = new System.Drawing.Size(120, 23);
 			this.InsNameLabel.Name = "InsNameLabel";
 			this.InsNameLabel.Text = "";
-			this.InsNameLabel.TabIndex = 83;
-			//
-			// PetListPanel
-			//
-			this.PetListPanel.Controls.Add(this.PetListGrid);
-			this.PetListPanel.Location = new System.Drawing.Point(936, 516);
-			this.PetListPanel.Size = new System.Drawing.Size(300, 160);
-			this.PetListPanel.Name = "PetListPanel";
-			this.PetListPanel.TabIndex = 84;
-			//
-			// CustDataPanel
-			//
-			this.CustDataPanel.Controls.Add(this.AddressPanel);
-			this.CustDataPanel.Controls.Add(this.CustNamePanel);
-			this.CustDataPanel.Controls.Add(this.CustMemoPanel);
-			this.CustDataPanel.Controls.Add(this.TelPanel);
-			this.CustDataPanel.Controls.Add(this.LastVisitPanel);
-			this.CustDataPanel.Controls.Add(this.AccrualsPanel);
-			this.CustDataPanel.Controls.Add(this.UserDate1Panel);
-			this.CustDataPanel.Location = new System.Drawing.Point(6, 550);
-			this.CustDataPanel.Size = new System.Drawing.Size(300, 160);
-			this.CustDataPanel.Name = "CustDataPanel";
-			this.CustDataPanel.TabIndex = 85;
+			this.InsNameLabel.TabIndex = 66;
 			//
 			// AddressPanel
 			//
 			this.AddressPanel.Controls.Add(this.Address2Label);
 			this.AddressPanel.Controls.Add(this.Address1Label);
-			this.AddressPanel.Location = new System.Drawing.Point(6, 6);
-			this.AddressPanel.Size = new System.Drawing.Size(300, 160);
+			this.AddressPanel.Controls.Add(this.PostcodeLabel);
+			this.AddressPanel.Location = new System.Drawing.Point(132, 6);
+			this.AddressPanel.Size = new System.Drawing.Size(390, 41);
 			this.AddressPanel.Name = "AddressPanel";
-			this.AddressPanel.TabIndex = 86;
+			this.AddressPanel.TabIndex = 67;
 			//
 			// Address2Label
 			//
@@ -1215,7 +1069,7 @@ namespace EvviZo
 			this.Address2Label.Size = new System.Drawing.Size(120, 23);
 			this.Address2Label.Name = "Address2Label";
 			this.Address2Label.Text = "";
-			this.Address2Label.TabIndex = 87;
+			this.Address2Label.TabIndex = 68;
 			//
 			// Address1Label
 			//
@@ -1223,24 +1077,24 @@ namespace EvviZo
 			this.Address1Label.Size = new System.Drawing.Size(120, 23);
 			this.Address1Label.Name = "Address1Label";
 			this.Address1Label.Text = "";
-			this.Address1Label.TabIndex = 88;
+			this.Address1Label.TabIndex = 69;
 			//
 			// PostcodeLabel
 			//
-			this.PostcodeLabel.Location = new System.Drawing.Point(132, 550);
+			this.PostcodeLabel.Location = new System.Drawing.Point(258, 6);
 			this.PostcodeLabel.Size = new System.Drawing.Size(120, 23);
 			this.PostcodeLabel.Name = "PostcodeLabel";
 			this.PostcodeLabel.Text = "";
-			this.PostcodeLabel.TabIndex = 89;
+			this.PostcodeLabel.TabIndex = 70;
 			//
 			// CustNamePanel
 			//
 			this.CustNamePanel.Controls.Add(this.CustNameLabel);
 			this.CustNamePanel.Controls.Add(this.CustNameKanaLabel);
-			this.CustNamePanel.Location = new System.Drawing.Point(316, 6);
-			this.CustNamePanel.Size = new System.Drawing.Size(300, 160);
+			this.CustNamePanel.Location = new System.Drawing.Point(6, 53);
+			this.CustNamePanel.Size = new System.Drawing.Size(264, 41);
 			this.CustNamePanel.Name = "CustNamePanel";
-			this.CustNamePanel.TabIndex = 90;
+			this.CustNamePanel.TabIndex = 71;
 			//
 			// CustNameLabel
 			//
@@ -1248,7 +1102,7 @@ namespace EvviZo
 			this.CustNameLabel.Size = new System.Drawing.Size(120, 23);
 			this.CustNameLabel.Name = "CustNameLabel";
 			this.CustNameLabel.Text = "";
-			this.CustNameLabel.TabIndex = 91;
+			this.CustNameLabel.TabIndex = 72;
 			//
 			// CustNameKanaLabel
 			//
@@ -1256,82 +1110,82 @@ namespace EvviZo
 			this.CustNameKanaLabel.Size = new System.Drawing.Size(120, 23);
 			this.CustNameKanaLabel.Name = "CustNameKanaLabel";
 			this.CustNameKanaLabel.Text = "";
-			this.CustNameKanaLabel.TabIndex = 92;
+			this.CustNameKanaLabel.TabIndex = 73;
 			//
 			// Label81Caption
 			//
-			this.Label81Caption.Location = new System.Drawing.Point(258, 550);
+			this.Label81Caption.Location = new System.Drawing.Point(276, 53);
 			this.Label81Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label81Caption.Name = "Label81Caption";
 			this.Label81Caption.Text = "";
-			this.Label81Caption.TabIndex = 93;
+			this.Label81Caption.TabIndex = 74;
 			//
 			// Dm2TitleLabel
 			//
-			this.Dm2TitleLabel.Location = new System.Drawing.Point(384, 550);
+			this.Dm2TitleLabel.Location = new System.Drawing.Point(402, 53);
 			this.Dm2TitleLabel.Size = new System.Drawing.Size(120, 23);
 			this.Dm2TitleLabel.Name = "Dm2TitleLabel";
 			this.Dm2TitleLabel.Text = "";
-			this.Dm2TitleLabel.TabIndex = 94;
+			this.Dm2TitleLabel.TabIndex = 75;
 			//
 			// Dm1TitleLabel
 			//
-			this.Dm1TitleLabel.Location = new System.Drawing.Point(6, 584);
+			this.Dm1TitleLabel.Location = new System.Drawing.Point(6, 100);
 			this.Dm1TitleLabel.Size = new System.Drawing.Size(120, 23);
 			this.Dm1TitleLabel.Name = "Dm1TitleLabel";
 			this.Dm1TitleLabel.Text = "";
-			this.Dm1TitleLabel.TabIndex = 95;
+			this.Dm1TitleLabel.TabIndex = 76;
 			//
 			// CustDelMovButton
 			//
-			this.CustDelMovButton.Location = new System.Drawing.Point(112, 584);
+			this.CustDelMovButton.Location = new System.Drawing.Point(132, 100);
 			this.CustDelMovButton.Size = new System.Drawing.Size(100, 30);
 			this.CustDelMovButton.Name = "CustDelMovButton";
 			this.CustDelMovButton.Text = "削除・移行";
 			this.CustDelMovButton.UseVisualStyleBackColor = true;
-			this.CustDelMovButton.TabIndex = 96;
+			this.CustDelMovButton.TabIndex = 77;
 			//
 			// CustEditButton
 			//
-			this.CustEditButton.Location = new System.Drawing.Point(218, 584);
+			this.CustEditButton.Location = new System.Drawing.Point(238, 100);
 			this.CustEditButton.Size = new System.Drawing.Size(100, 30);
 			this.CustEditButton.Name = "CustEditButton";
 			this.CustEditButton.Text = "編集";
 			this.CustEditButton.UseVisualStyleBackColor = true;
-			this.CustEditButton.TabIndex = 97;
+			this.CustEditButton.TabIndex = 78;
 			//
 			// CustNewButton
 			//
-			this.CustNewButton.Location = new System.Drawing.Point(324, 584);
+			this.CustNewButton.Location = new System.Drawing.Point(344, 100);
 			this.CustNewButton.Size = new System.Drawing.Size(100, 30);
 			this.CustNewButton.Name = "CustNewButton";
 			this.CustNewButton.Text = "新規";
 			this.CustNewButton.UseVisualStyleBackColor = true;
-			this.CustNewButton.TabIndex = 98;
+			this.CustNewButton.TabIndex = 79;
 			//
 			// Label97Caption
 			//
-			this.Label97Caption.Location = new System.Drawing.Point(6, 618);
+			this.Label97Caption.Location = new System.Drawing.Point(450, 100);
 			this.Label97Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label97Caption.Name = "Label97Caption";
 			this.Label97Caption.Text = "";
-			this.Label97Caption.TabIndex = 99;
+			this.Label97Caption.TabIndex = 80;
 			//
 			// Label98Caption
 			//
-			this.Label98Caption.Location = new System.Drawing.Point(132, 618);
+			this.Label98Caption.Location = new System.Drawing.Point(6, 136);
 			this.Label98Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label98Caption.Name = "Label98Caption";
 			this.Label98Caption.Text = "";
-			this.Label98Caption.TabIndex = 100;
+			this.Label98Caption.TabIndex = 81;
 			//
 			// CustMemoPanel
 			//
 			this.CustMemoPanel.Controls.Add(this.MemoCustLabel);
-			this.CustMemoPanel.Location = new System.Drawing.Point(626, 6);
-			this.CustMemoPanel.Size = new System.Drawing.Size(300, 160);
+			this.CustMemoPanel.Location = new System.Drawing.Point(132, 136);
+			this.CustMemoPanel.Size = new System.Drawing.Size(138, 41);
 			this.CustMemoPanel.Name = "CustMemoPanel";
-			this.CustMemoPanel.TabIndex = 101;
+			this.CustMemoPanel.TabIndex = 82;
 			//
 			// TelPanel
 			//
@@ -1339,10 +1193,10 @@ namespace EvviZo
 			this.TelPanel.Controls.Add(this.Tel1Label);
 			this.TelPanel.Controls.Add(this.Tel3Label);
 			this.TelPanel.Controls.Add(this.Tel2Label);
-			this.TelPanel.Location = new System.Drawing.Point(936, 6);
-			this.TelPanel.Size = new System.Drawing.Size(300, 160);
+			this.TelPanel.Location = new System.Drawing.Point(6, 183);
+			this.TelPanel.Size = new System.Drawing.Size(516, 41);
 			this.TelPanel.Name = "TelPanel";
-			this.TelPanel.TabIndex = 102;
+			this.TelPanel.TabIndex = 83;
 			//
 			// Tel4Label
 			//
@@ -1350,7 +1204,7 @@ namespace EvviZo
 			this.Tel4Label.Size = new System.Drawing.Size(120, 23);
 			this.Tel4Label.Name = "Tel4Label";
 			this.Tel4Label.Text = "";
-			this.Tel4Label.TabIndex = 103;
+			this.Tel4Label.TabIndex = 84;
 			//
 			// Tel1Label
 			//
@@ -1358,7 +1212,7 @@ namespace EvviZo
 			this.Tel1Label.Size = new System.Drawing.Size(120, 23);
 			this.Tel1Label.Name = "Tel1Label";
 			this.Tel1Label.Text = "";
-			this.Tel1Label.TabIndex = 104;
+			this.Tel1Label.TabIndex = 85;
 			//
 			// Tel3Label
 			//
@@ -1366,7 +1220,7 @@ namespace EvviZo
 			this.Tel3Label.Size = new System.Drawing.Size(120, 23);
 			this.Tel3Label.Name = "Tel3Label";
 			this.Tel3Label.Text = "";
-			this.Tel3Label.TabIndex = 105;
+			this.Tel3Label.TabIndex = 86;
 			//
 			// Tel2Label
 			//
@@ -1374,47 +1228,47 @@ namespace EvviZo
 			this.Tel2Label.Size = new System.Drawing.Size(120, 23);
 			this.Tel2Label.Name = "Tel2Label";
 			this.Tel2Label.Text = "";
-			this.Tel2Label.TabIndex = 106;
+			this.Tel2Label.TabIndex = 87;
 			//
 			// TypeCustLabel
 			//
-			this.TypeCustLabel.Location = new System.Drawing.Point(258, 618);
+			this.TypeCustLabel.Location = new System.Drawing.Point(6, 230);
 			this.TypeCustLabel.Size = new System.Drawing.Size(120, 23);
 			this.TypeCustLabel.Name = "TypeCustLabel";
 			this.TypeCustLabel.Text = "";
-			this.TypeCustLabel.TabIndex = 107;
+			this.TypeCustLabel.TabIndex = 88;
 			//
 			// CustDm2Label
 			//
-			this.CustDm2Label.Location = new System.Drawing.Point(384, 618);
+			this.CustDm2Label.Location = new System.Drawing.Point(132, 230);
 			this.CustDm2Label.Size = new System.Drawing.Size(120, 23);
 			this.CustDm2Label.Name = "CustDm2Label";
 			this.CustDm2Label.Text = "";
-			this.CustDm2Label.TabIndex = 108;
+			this.CustDm2Label.TabIndex = 89;
 			//
 			// CustDm1Label
 			//
-			this.CustDm1Label.Location = new System.Drawing.Point(6, 652);
+			this.CustDm1Label.Location = new System.Drawing.Point(258, 230);
 			this.CustDm1Label.Size = new System.Drawing.Size(120, 23);
 			this.CustDm1Label.Name = "CustDm1Label";
 			this.CustDm1Label.Text = "";
-			this.CustDm1Label.TabIndex = 109;
+			this.CustDm1Label.TabIndex = 90;
 			//
 			// LastVisitPanel
 			//
 			this.LastVisitPanel.Controls.Add(this.LastVisitLabel);
-			this.LastVisitPanel.Location = new System.Drawing.Point(6, 40);
-			this.LastVisitPanel.Size = new System.Drawing.Size(300, 160);
+			this.LastVisitPanel.Location = new System.Drawing.Point(384, 230);
+			this.LastVisitPanel.Size = new System.Drawing.Size(138, 41);
 			this.LastVisitPanel.Name = "LastVisitPanel";
-			this.LastVisitPanel.TabIndex = 110;
+			this.LastVisitPanel.TabIndex = 91;
 			//
 			// Label9Caption
 			//
-			this.Label9Caption.Location = new System.Drawing.Point(132, 652);
+			this.Label9Caption.Location = new System.Drawing.Point(6, 277);
 			this.Label9Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label9Caption.Name = "Label9Caption";
 			this.Label9Caption.Text = "";
-			this.Label9Caption.TabIndex = 111;
+			this.Label9Caption.TabIndex = 92;
 			//
 			// LastVisitLabel
 			//
@@ -1422,109 +1276,119 @@ namespace EvviZo
 			this.LastVisitLabel.Size = new System.Drawing.Size(120, 23);
 			this.LastVisitLabel.Name = "LastVisitLabel";
 			this.LastVisitLabel.Text = "";
-			this.LastVisitLabel.TabIndex = 112;
+			this.LastVisitLabel.TabIndex = 93;
 			//
 			// AccrualsPanel
 			//
-			this.AccrualsPanel.Location = new System.Drawing.Point(316, 40);
-			this.AccrualsPanel.Size = new System.Drawing.Size(300, 160);
+			this.AccrualsPanel.Controls.Add(this.PointButton);
+			this.AccrualsPanel.Controls.Add(this.TotalPointLabel);
+			this.AccrualsPanel.Controls.Add(this.Label12Caption);
+			this.AccrualsPanel.Controls.Add(this.Label13Caption);
+			this.AccrualsPanel.Controls.Add(this.UnpaidLabel);
+			this.AccrualsPanel.Controls.Add(this.DepositLabel);
+			this.AccrualsPanel.Location = new System.Drawing.Point(6, 306);
+			this.AccrualsPanel.Size = new System.Drawing.Size(496, 77);
 			this.AccrualsPanel.Name = "AccrualsPanel";
-			this.AccrualsPanel.TabIndex = 113;
+			this.AccrualsPanel.TabIndex = 94;
 			//
 			// TotalPointLabel
 			//
-			this.TotalPointLabel.Location = new System.Drawing.Point(258, 652);
+			this.TotalPointLabel.Location = new System.Drawing.Point(112, 6);
 			this.TotalPointLabel.Size = new System.Drawing.Size(120, 23);
 			this.TotalPointLabel.Name = "TotalPointLabel";
 			this.TotalPointLabel.Text = "";
-			this.TotalPointLabel.TabIndex = 114;
+			this.TotalPointLabel.TabIndex = 95;
 			//
 			// Label12Caption
 			//
-			this.Label12Caption.Location = new System.Drawing.Point(384, 652);
+			this.Label12Caption.Location = new System.Drawing.Point(238, 6);
 			this.Label12Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label12Caption.Name = "Label12Caption";
 			this.Label12Caption.Text = "";
-			this.Label12Caption.TabIndex = 115;
+			this.Label12Caption.TabIndex = 96;
 			//
 			// Label13Caption
 			//
-			this.Label13Caption.Location = new System.Drawing.Point(6, 686);
+			this.Label13Caption.Location = new System.Drawing.Point(364, 6);
 			this.Label13Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label13Caption.Name = "Label13Caption";
 			this.Label13Caption.Text = "";
-			this.Label13Caption.TabIndex = 116;
+			this.Label13Caption.TabIndex = 97;
 			//
 			// UnpaidLabel
 			//
-			this.UnpaidLabel.Location = new System.Drawing.Point(132, 686);
+			this.UnpaidLabel.Location = new System.Drawing.Point(6, 42);
 			this.UnpaidLabel.Size = new System.Drawing.Size(120, 23);
 			this.UnpaidLabel.Name = "UnpaidLabel";
 			this.UnpaidLabel.Text = "";
-			this.UnpaidLabel.TabIndex = 117;
+			this.UnpaidLabel.TabIndex = 98;
 			//
 			// DepositLabel
 			//
-			this.DepositLabel.Location = new System.Drawing.Point(258, 686);
+			this.DepositLabel.Location = new System.Drawing.Point(132, 42);
 			this.DepositLabel.Size = new System.Drawing.Size(120, 23);
 			this.DepositLabel.Name = "DepositLabel";
 			this.DepositLabel.Text = "";
-			this.DepositLabel.TabIndex = 118;
+			this.DepositLabel.TabIndex = 99;
 			//
 			// Label16Caption
 			//
-			this.Label16Caption.Location = new System.Drawing.Point(384, 686);
+			this.Label16Caption.Location = new System.Drawing.Point(6, 389);
 			this.Label16Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label16Caption.Name = "Label16Caption";
 			this.Label16Caption.Text = "";
-			this.Label16Caption.TabIndex = 119;
+			this.Label16Caption.TabIndex = 100;
 			//
 			// CustomerNoLabel
 			//
-			this.CustomerNoLabel.Location = new System.Drawing.Point(6, 720);
+			this.CustomerNoLabel.Location = new System.Drawing.Point(132, 389);
 			this.CustomerNoLabel.Size = new System.Drawing.Size(120, 23);
 			this.CustomerNoLabel.Name = "CustomerNoLabel";
 			this.CustomerNoLabel.Text = "";
-			this.CustomerNoLabel.TabIndex = 120;
+			this.CustomerNoLabel.TabIndex = 101;
 			//
 			// UserDate1Panel
 			//
-			this.UserDate1Panel.Location = new System.Drawing.Point(626, 40);
-			this.UserDate1Panel.Size = new System.Drawing.Size(300, 160);
+			this.UserDate1Panel.Controls.Add(this.UserDef1DateLabel);
+			this.UserDate1Panel.Controls.Add(this.UserDef1DateNameLabel);
+			this.UserDate1Panel.Controls.Add(this.UserDef1TypeLabel);
+			this.UserDate1Panel.Controls.Add(this.UserDef1TypeNameLabel);
+			this.UserDate1Panel.Location = new System.Drawing.Point(6, 418);
+			this.UserDate1Panel.Size = new System.Drawing.Size(516, 41);
 			this.UserDate1Panel.Name = "UserDate1Panel";
-			this.UserDate1Panel.TabIndex = 121;
+			this.UserDate1Panel.TabIndex = 102;
 			//
 			// UserDef1DateLabel
 			//
-			this.UserDef1DateLabel.Location = new System.Drawing.Point(132, 720);
+			this.UserDef1DateLabel.Location = new System.Drawing.Point(6, 6);
 			this.UserDef1DateLabel.Size = new System.Drawing.Size(120, 23);
 			this.UserDef1DateLabel.Name = "UserDef1DateLabel";
 			this.UserDef1DateLabel.Text = "";
-			this.UserDef1DateLabel.TabIndex = 122;
+			this.UserDef1DateLabel.TabIndex = 103;
 			//
 			// UserDef1DateNameLabel
 			//
-			this.UserDef1DateNameLabel.Location = new System.Drawing.Point(258, 720);
+			this.UserDef1DateNameLabel.Location = new System.Drawing.Point(132, 6);
 			this.UserDef1DateNameLabel.Size = new System.Drawing.Size(120, 23);
 			this.UserDef1DateNameLabel.Name = "UserDef1DateNameLabel";
 			this.UserDef1DateNameLabel.Text = "";
-			this.UserDef1DateNameLabel.TabIndex = 123;
+			this.UserDef1DateNameLabel.TabIndex = 104;
 			//
 			// UserDef1TypeLabel
 			//
-			this.UserDef1TypeLabel.Location = new System.Drawing.Point(384, 720);
+			this.UserDef1TypeLabel.Location = new System.Drawing.Point(258, 6);
 			this.UserDef1TypeLabel.Size = new System.Drawing.Size(120, 23);
 			this.UserDef1TypeLabel.Name = "UserDef1TypeLabel";
 			this.UserDef1TypeLabel.Text = "";
-			this.UserDef1TypeLabel.TabIndex = 124;
+			this.UserDef1TypeLabel.TabIndex = 105;
 			//
 			// UserDef1TypeNameLabel
 			//
-			this.UserDef1TypeNameLabel.Location = new System.Drawing.Point(6, 754);
+			this.UserDef1TypeNameLabel.Location = new System.Drawing.Point(384, 6);
 			this.UserDef1TypeNameLabel.Size = new System.Drawing.Size(120, 23);
 			this.UserDef1TypeNameLabel.Name = "UserDef1TypeNameLabel";
 			this.UserDef1TypeNameLabel.Text = "";
-			this.UserDef1TypeNameLabel.TabIndex = 125;
+			this.UserDef1TypeNameLabel.TabIndex = 106;
 			//
 			// MemoCustLabel
 			//
@@ -1532,16 +1396,16 @@ namespace EvviZo
 			this.MemoCustLabel.Size = new System.Drawing.Size(120, 23);
 			this.MemoCustLabel.Name = "MemoCustLabel";
 			this.MemoCustLabel.Text = "";
-			this.MemoCustLabel.TabIndex = 126;
+			this.MemoCustLabel.TabIndex = 107;
 			//
 			// DispDeadCheckBox
 			//
-			this.DispDeadCheckBox.Location = new System.Drawing.Point(132, 754);
+			this.DispDeadCheckBox.Location = new System.Drawing.Point(412, 35);
 			this.DispDeadCheckBox.Size = new System.Drawing.Size(120, 23);
 			this.DispDeadCheckBox.Name = "DispDeadCheckBox";
 			this.DispDeadCheckBox.Text = "死亡を表示";
 			this.DispDeadCheckBox.UseVisualStyleBackColor = true;
-			this.DispDeadCheckBox.TabIndex = 127;
+			this.DispDeadCheckBox.TabIndex = 108;
 			//
 			// CustRegistTimer
 			//
@@ -1551,15 +1415,6 @@ namespace EvviZo
 			//
 			this.PetAddTimer.Interval = 100;
 			//
-			// DelFaceImageButton
-			//
-			this.DelFaceImageButton.Location = new System.Drawing.Point(218, 754);
-			this.DelFaceImageButton.Size = new System.Drawing.Size(100, 30);
-			this.DelFaceImageButton.Name = "DelFaceImageButton";
-			this.DelFaceImageButton.Text = "削除";
-			this.DelFaceImageButton.UseVisualStyleBackColor = true;
-			this.DelFaceImageButton.TabIndex = 128;
-			//
 			// FaceImageNextButton
 			//
 			this.FaceImageNextButton.Location = new System.Drawing.Point(6, 6);
@@ -1567,7 +1422,7 @@ namespace EvviZo
 			this.FaceImageNextButton.Name = "FaceImageNextButton";
 			this.FaceImageNextButton.Text = "▶";
 			this.FaceImageNextButton.UseVisualStyleBackColor = true;
-			this.FaceImageNextButton.TabIndex = 129;
+			this.FaceImageNextButton.TabIndex = 109;
 			//
 			// FaceImagePrevButton
 			//
@@ -1576,416 +1431,562 @@ namespace EvviZo
 			this.FaceImagePrevButton.Name = "FaceImagePrevButton";
 			this.FaceImagePrevButton.Text = "◀";
 			this.FaceImagePrevButton.UseVisualStyleBackColor = true;
-			this.FaceImagePrevButton.TabIndex = 130;
-			//
-			// FaceImagePanel
-			//
-			this.FaceImagePanel.Controls.Add(this.FaceImageNextButton);
-			this.FaceImagePanel.Controls.Add(this.FaceImagePrevButton);
-			this.FaceImagePanel.Location = new System.Drawing.Point(936, 754);
-			this.FaceImagePanel.Size = new System.Drawing.Size(300, 160);
-			this.FaceImagePanel.Name = "FaceImagePanel";
-			this.FaceImagePanel.TabIndex = 131;
-			//
-			// ShootDateLabel
-			//
-			this.ShootDateLabel.Location = new System.Drawing.Point(6, 788);
-			this.ShootDateLabel.Size = new System.Drawing.Size(120, 23);
-			this.ShootDateLabel.Name = "ShootDateLabel";
-			this.ShootDateLabel.Text = "";
-			this.ShootDateLabel.TabIndex = 132;
-			//
-			// RegistDateLabel
-			//
-			this.RegistDateLabel.Location = new System.Drawing.Point(132, 788);
-			this.RegistDateLabel.Size = new System.Drawing.Size(120, 23);
-			this.RegistDateLabel.Name = "RegistDateLabel";
-			this.RegistDateLabel.Text = "";
-			this.RegistDateLabel.TabIndex = 133;
-			//
-			// SearchButton
-			//
-			this.SearchButton.Location = new System.Drawing.Point(218, 788);
-			this.SearchButton.Size = new System.Drawing.Size(100, 30);
-			this.SearchButton.Name = "SearchButton";
-			this.SearchButton.Text = "検索";
-			this.SearchButton.UseVisualStyleBackColor = true;
-			this.SearchButton.TabIndex = 134;
-			//
-			// SearchTextBox
-			//
-			this.SearchTextBox.Location = new System.Drawing.Point(384, 788);
-			this.SearchTextBox.Size = new System.Drawing.Size(120, 23);
-			this.SearchTextBox.Name = "SearchTextBox";
-			this.SearchTextBox.TabIndex = 135;
+			this.FaceImagePrevButton.TabIndex = 110;
 			//
 			// CustomerNoTextBox
 			//
-			this.CustomerNoTextBox.Location = new System.Drawing.Point(6, 822);
+			this.CustomerNoTextBox.Location = new System.Drawing.Point(6, 465);
 			this.CustomerNoTextBox.Size = new System.Drawing.Size(120, 23);
 			this.CustomerNoTextBox.Name = "CustomerNoTextBox";
-			this.CustomerNoTextBox.TabIndex = 136;
+			this.CustomerNoTextBox.TabIndex = 111;
 			//
 			// HospLabel
 			//
-			this.HospLabel.Location = new System.Drawing.Point(132, 822);
+			this.HospLabel.Location = new System.Drawing.Point(132, 122);
 			this.HospLabel.Size = new System.Drawing.Size(120, 23);
 			this.HospLabel.Name = "HospLabel";
 			this.HospLabel.Text = "";
-			this.HospLabel.TabIndex = 137;
+			this.HospLabel.TabIndex = 112;
 			//
 			// NyoResultLabel
 			//
-			this.NyoResultLabel.Location = new System.Drawing.Point(258, 822);
+			this.NyoResultLabel.Location = new System.Drawing.Point(258, 122);
 			this.NyoResultLabel.Size = new System.Drawing.Size(120, 23);
 			this.NyoResultLabel.Name = "NyoResultLabel";
 			this.NyoResultLabel.Text = "";
-			this.NyoResultLabel.TabIndex = 138;
+			this.NyoResultLabel.TabIndex = 113;
 			//
 			// NyoDateLabel
 			//
-			this.NyoDateLabel.Location = new System.Drawing.Point(384, 822);
+			this.NyoDateLabel.Location = new System.Drawing.Point(384, 122);
 			this.NyoDateLabel.Size = new System.Drawing.Size(120, 23);
 			this.NyoDateLabel.Name = "NyoDateLabel";
 			this.NyoDateLabel.Text = "";
-			this.NyoDateLabel.TabIndex = 139;
+			this.NyoDateLabel.TabIndex = 114;
 			//
 			// NyoCapLabel
 			//
-			this.NyoCapLabel.Location = new System.Drawing.Point(6, 856);
+			this.NyoCapLabel.Location = new System.Drawing.Point(6, 151);
 			this.NyoCapLabel.Size = new System.Drawing.Size(120, 23);
 			this.NyoCapLabel.Name = "NyoCapLabel";
 			this.NyoCapLabel.Text = "";
-			this.NyoCapLabel.TabIndex = 140;
+			this.NyoCapLabel.TabIndex = 115;
 			//
 			// OutorderResultLabel
 			//
-			this.OutorderResultLabel.Location = new System.Drawing.Point(132, 856);
+			this.OutorderResultLabel.Location = new System.Drawing.Point(132, 151);
 			this.OutorderResultLabel.Size = new System.Drawing.Size(120, 23);
 			this.OutorderResultLabel.Name = "OutorderResultLabel";
 			this.OutorderResultLabel.Text = "";
-			this.OutorderResultLabel.TabIndex = 141;
+			this.OutorderResultLabel.TabIndex = 116;
 			//
 			// OutorderDateLabel
 			//
-			this.OutorderDateLabel.Location = new System.Drawing.Point(258, 856);
+			this.OutorderDateLabel.Location = new System.Drawing.Point(258, 151);
 			this.OutorderDateLabel.Size = new System.Drawing.Size(120, 23);
 			this.OutorderDateLabel.Name = "OutorderDateLabel";
 			this.OutorderDateLabel.Text = "";
-			this.OutorderDateLabel.TabIndex = 142;
+			this.OutorderDateLabel.TabIndex = 117;
 			//
 			// LabelEx1Caption
 			//
-			this.LabelEx1Caption.Location = new System.Drawing.Point(384, 856);
+			this.LabelEx1Caption.Location = new System.Drawing.Point(384, 151);
 			this.LabelEx1Caption.Size = new System.Drawing.Size(120, 23);
 			this.LabelEx1Caption.Name = "LabelEx1Caption";
 			this.LabelEx1Caption.Text = "";
-			this.LabelEx1Caption.TabIndex = 143;
+			this.LabelEx1Caption.TabIndex = 118;
 			//
 			// ConsultDate1Label
 			//
-			this.ConsultDate1Label.Location = new System.Drawing.Point(6, 890);
+			this.ConsultDate1Label.Location = new System.Drawing.Point(6, 180);
 			this.ConsultDate1Label.Size = new System.Drawing.Size(120, 23);
 			this.ConsultDate1Label.Name = "ConsultDate1Label";
 			this.ConsultDate1Label.Text = "";
-			this.ConsultDate1Label.TabIndex = 144;
+			this.ConsultDate1Label.TabIndex = 119;
 			//
 			// Attending1Label
 			//
-			this.Attending1Label.Location = new System.Drawing.Point(132, 890);
+			this.Attending1Label.Location = new System.Drawing.Point(132, 180);
 			this.Attending1Label.Size = new System.Drawing.Size(120, 23);
 			this.Attending1Label.Name = "Attending1Label";
 			this.Attending1Label.Text = "";
-			this.Attending1Label.TabIndex = 145;
+			this.Attending1Label.TabIndex = 120;
 			//
 			// ConsultDate3Label
 			//
-			this.ConsultDate3Label.Location = new System.Drawing.Point(258, 890);
+			this.ConsultDate3Label.Location = new System.Drawing.Point(258, 180);
 			this.ConsultDate3Label.Size = new System.Drawing.Size(120, 23);
 			this.ConsultDate3Label.Name = "ConsultDate3Label";
 			this.ConsultDate3Label.Text = "";
-			this.ConsultDate3Label.TabIndex = 146;
+			this.ConsultDate3Label.TabIndex = 121;
 			//
 			// Attending3Label
 			//
-			this.Attending3Label.Location = new System.Drawing.Point(384, 890);
+			this.Attending3Label.Location = new System.Drawing.Point(384, 180);
 			this.Attending3Label.Size = new System.Drawing.Size(120, 23);
 			this.Attending3Label.Name = "Attending3Label";
 			this.Attending3Label.Text = "";
-			this.Attending3Label.TabIndex = 147;
+			this.Attending3Label.TabIndex = 122;
 			//
 			// ConsultDate2Label
 			//
-			this.ConsultDate2Label.Location = new System.Drawing.Point(6, 924);
+			this.ConsultDate2Label.Location = new System.Drawing.Point(6, 209);
 			this.ConsultDate2Label.Size = new System.Drawing.Size(120, 23);
 			this.ConsultDate2Label.Name = "ConsultDate2Label";
 			this.ConsultDate2Label.Text = "";
-			this.ConsultDate2Label.TabIndex = 148;
+			this.ConsultDate2Label.TabIndex = 123;
 			//
 			// Attending2Label
 			//
-			this.Attending2Label.Location = new System.Drawing.Point(132, 924);
+			this.Attending2Label.Location = new System.Drawing.Point(132, 209);
 			this.Attending2Label.Size = new System.Drawing.Size(120, 23);
 			this.Attending2Label.Name = "Attending2Label";
 			this.Attending2Label.Text = "";
-			this.Attending2Label.TabIndex = 149;
+			this.Attending2Label.TabIndex = 124;
 			//
 			// ConsultMemo3Label
 			//
-			this.ConsultMemo3Label.Location = new System.Drawing.Point(258, 924);
+			this.ConsultMemo3Label.Location = new System.Drawing.Point(258, 209);
 			this.ConsultMemo3Label.Size = new System.Drawing.Size(120, 23);
 			this.ConsultMemo3Label.Name = "ConsultMemo3Label";
 			this.ConsultMemo3Label.Text = "";
-			this.ConsultMemo3Label.TabIndex = 150;
+			this.ConsultMemo3Label.TabIndex = 125;
 			//
 			// ConsultMemo1Label
 			//
-			this.ConsultMemo1Label.Location = new System.Drawing.Point(384, 924);
+			this.ConsultMemo1Label.Location = new System.Drawing.Point(384, 209);
 			this.ConsultMemo1Label.Size = new System.Drawing.Size(120, 23);
 			this.ConsultMemo1Label.Name = "ConsultMemo1Label";
 			this.ConsultMemo1Label.Text = "";
-			this.ConsultMemo1Label.TabIndex = 151;
+			this.ConsultMemo1Label.TabIndex = 126;
 			//
 			// ConsultMemo2Label
 			//
-			this.ConsultMemo2Label.Location = new System.Drawing.Point(6, 958);
+			this.ConsultMemo2Label.Location = new System.Drawing.Point(6, 238);
 			this.ConsultMemo2Label.Size = new System.Drawing.Size(120, 23);
 			this.ConsultMemo2Label.Name = "ConsultMemo2Label";
 			this.ConsultMemo2Label.Text = "";
-			this.ConsultMemo2Label.TabIndex = 152;
+			this.ConsultMemo2Label.TabIndex = 127;
 			//
 			// Anamnesia1Label
 			//
-			this.Anamnesia1Label.Location = new System.Drawing.Point(132, 958);
+			this.Anamnesia1Label.Location = new System.Drawing.Point(132, 238);
 			this.Anamnesia1Label.Size = new System.Drawing.Size(120, 23);
 			this.Anamnesia1Label.Name = "Anamnesia1Label";
 			this.Anamnesia1Label.Text = "";
-			this.Anamnesia1Label.TabIndex = 153;
+			this.Anamnesia1Label.TabIndex = 128;
 			//
 			// Anamnesia2Label
 			//
-			this.Anamnesia2Label.Location = new System.Drawing.Point(258, 958);
+			this.Anamnesia2Label.Location = new System.Drawing.Point(258, 238);
 			this.Anamnesia2Label.Size = new System.Drawing.Size(120, 23);
 			this.Anamnesia2Label.Name = "Anamnesia2Label";
 			this.Anamnesia2Label.Text = "";
-			this.Anamnesia2Label.TabIndex = 154;
+			this.Anamnesia2Label.TabIndex = 129;
 			//
 			// Anamnesia3Label
 			//
-			this.Anamnesia3Label.Location = new System.Drawing.Point(384, 958);
+			this.Anamnesia3Label.Location = new System.Drawing.Point(384, 238);
 			this.Anamnesia3Label.Size = new System.Drawing.Size(120, 23);
 			this.Anamnesia3Label.Name = "Anamnesia3Label";
 			this.Anamnesia3Label.Text = "";
-			this.Anamnesia3Label.TabIndex = 155;
+			this.Anamnesia3Label.TabIndex = 130;
 			//
 			// BenResultLabel
 			//
-			this.BenResultLabel.Location = new System.Drawing.Point(6, 992);
+			this.BenResultLabel.Location = new System.Drawing.Point(6, 267);
 			this.BenResultLabel.Size = new System.Drawing.Size(120, 23);
 			this.BenResultLabel.Name = "BenResultLabel";
 			this.BenResultLabel.Text = "";
-			this.BenResultLabel.TabIndex = 156;
+			this.BenResultLabel.TabIndex = 131;
 			//
 			// BenDateLabel
 			//
-			this.BenDateLabel.Location = new System.Drawing.Point(132, 992);
+			this.BenDateLabel.Location = new System.Drawing.Point(132, 267);
 			this.BenDateLabel.Size = new System.Drawing.Size(120, 23);
 			this.BenDateLabel.Name = "BenDateLabel";
 			this.BenDateLabel.Text = "";
-			this.BenDateLabel.TabIndex = 157;
+			this.BenDateLabel.TabIndex = 132;
 			//
 			// BenCapLabel
 			//
-			this.BenCapLabel.Location = new System.Drawing.Point(258, 992);
+			this.BenCapLabel.Location = new System.Drawing.Point(258, 267);
 			this.BenCapLabel.Size = new System.Drawing.Size(120, 23);
 			this.BenCapLabel.Name = "BenCapLabel";
 			this.BenCapLabel.Text = "";
-			this.BenCapLabel.TabIndex = 158;
-			//
-			// ReserveRegisterButton
-			//
-			this.ReserveRegisterButton.Location = new System.Drawing.Point(324, 992);
-			this.ReserveRegisterButton.Size = new System.Drawing.Size(100, 30);
-			this.ReserveRegisterButton.Name = "ReserveRegisterButton";
-			this.ReserveRegisterButton.Text = "予約";
-			this.ReserveRegisterButton.UseVisualStyleBackColor = true;
-			this.ReserveRegisterButton.TabIndex = 159;
+			this.BenCapLabel.TabIndex = 133;
 			//
 			// SalesHistoryPetAllRadio
 			//
-			this.SalesHistoryPetAllRadio.Location = new System.Drawing.Point(6, 6);
+			this.SalesHistoryPetAllRadio.Location = new System.Drawing.Point(238, 6);
 			this.SalesHistoryPetAllRadio.Size = new System.Drawing.Size(120, 23);
 			this.SalesHistoryPetAllRadio.Name = "SalesHistoryPetAllRadio";
 			this.SalesHistoryPetAllRadio.Text = "全て";
 			this.SalesHistoryPetAllRadio.UseVisualStyleBackColor = true;
-			this.SalesHistoryPetAllRadio.TabIndex = 160;
+			this.SalesHistoryPetAllRadio.TabIndex = 134;
 			//
 			// SalesHistoryPetSelectedRadio
 			//
-			this.SalesHistoryPetSelectedRadio.Location = new System.Drawing.Point(132, 6);
+			this.SalesHistoryPetSelectedRadio.Location = new System.Drawing.Point(364, 6);
 			this.SalesHistoryPetSelectedRadio.Size = new System.Drawing.Size(120, 23);
 			this.SalesHistoryPetSelectedRadio.Name = "SalesHistoryPetSelectedRadio";
 			this.SalesHistoryPetSelectedRadio.Text = "選択中のペット";
 			this.SalesHistoryPetSelectedRadio.UseVisualStyleBackColor = true;
-			this.SalesHistoryPetSelectedRadio.TabIndex = 161;
+			this.SalesHistoryPetSelectedRadio.TabIndex = 135;
 			//
 			// SalesDetailGrid
 			//
 			this.SalesDetailGrid.Location = new System.Drawing.Point(6, 6);
 			this.SalesDetailGrid.Size = new System.Drawing.Size(400, 200);
 			this.SalesDetailGrid.Name = "SalesDetailGrid";
-			this.SalesDetailGrid.TabIndex = 162;
+			this.SalesDetailGrid.TabIndex = 136;
 			//
 			// SalesGrid
 			//
-			this.SalesGrid.Location = new System.Drawing.Point(626, 6);
+			this.SalesGrid.Location = new System.Drawing.Point(6, 42);
 			this.SalesGrid.Size = new System.Drawing.Size(400, 200);
 			this.SalesGrid.Name = "SalesGrid";
-			this.SalesGrid.TabIndex = 163;
+			this.SalesGrid.TabIndex = 137;
 			//
 			// CopySpecDetailButton
 			//
-			this.CopySpecDetailButton.Location = new System.Drawing.Point(6, 1026);
+			this.CopySpecDetailButton.Location = new System.Drawing.Point(6, 248);
 			this.CopySpecDetailButton.Size = new System.Drawing.Size(100, 30);
 			this.CopySpecDetailButton.Name = "CopySpecDetailButton";
 			this.CopySpecDetailButton.Text = "明細コピー";
 			this.CopySpecDetailButton.UseVisualStyleBackColor = true;
-			this.CopySpecDetailButton.TabIndex = 164;
+			this.CopySpecDetailButton.TabIndex = 138;
 			//
 			// Label5Caption
 			//
-			this.Label5Caption.Location = new System.Drawing.Point(132, 1026);
+			this.Label5Caption.Location = new System.Drawing.Point(384, 267);
 			this.Label5Caption.Size = new System.Drawing.Size(120, 23);
 			this.Label5Caption.Name = "Label5Caption";
 			this.Label5Caption.Text = "";
-			this.Label5Caption.TabIndex = 165;
+			this.Label5Caption.TabIndex = 139;
+			//
+			// TitleLabel
+			//
+			this.TitleLabel.Location = new System.Drawing.Point(258, 6);
+			this.TitleLabel.Size = new System.Drawing.Size(120, 23);
+			this.TitleLabel.Name = "TitleLabel";
+			this.TitleLabel.Text = "";
+			this.TitleLabel.TabIndex = 140;
+			//
+			// SearchTextBox
+			//
+			this.SearchTextBox.Location = new System.Drawing.Point(384, 6);
+			this.SearchTextBox.Size = new System.Drawing.Size(120, 23);
+			this.SearchTextBox.Name = "SearchTextBox";
+			this.SearchTextBox.TabIndex = 141;
+			//
+			// SearchButton
+			//
+			this.SearchButton.Location = new System.Drawing.Point(510, 6);
+			this.SearchButton.Size = new System.Drawing.Size(100, 30);
+			this.SearchButton.Name = "SearchButton";
+			this.SearchButton.Text = "検索";
+			this.SearchButton.UseVisualStyleBackColor = true;
+			this.SearchButton.TabIndex = 142;
+			//
+			// SearchLeftTabButton
+			//
+			this.SearchLeftTabButton.Location = new System.Drawing.Point(616, 6);
+			this.SearchLeftTabButton.Size = new System.Drawing.Size(100, 30);
+			this.SearchLeftTabButton.Name = "SearchLeftTabButton";
+			this.SearchLeftTabButton.Text = "検索";
+			this.SearchLeftTabButton.UseVisualStyleBackColor = true;
+			this.SearchLeftTabButton.TabIndex = 143;
+			//
+			// CustTopButton
+			//
+			this.CustTopButton.Location = new System.Drawing.Point(722, 6);
+			this.CustTopButton.Size = new System.Drawing.Size(100, 30);
+			this.CustTopButton.Name = "CustTopButton";
+			this.CustTopButton.Text = "|◀";
+			this.CustTopButton.UseVisualStyleBackColor = true;
+			this.CustTopButton.TabIndex = 144;
+			//
+			// CustPrevButton
+			//
+			this.CustPrevButton.Location = new System.Drawing.Point(828, 6);
+			this.CustPrevButton.Size = new System.Drawing.Size(100, 30);
+			this.CustPrevButton.Name = "CustPrevButton";
+			this.CustPrevButton.Text = "◀";
+			this.CustPrevButton.UseVisualStyleBackColor = true;
+			this.CustPrevButton.TabIndex = 145;
+			//
+			// CustNextButton
+			//
+			this.CustNextButton.Location = new System.Drawing.Point(934, 6);
+			this.CustNextButton.Size = new System.Drawing.Size(100, 30);
+			this.CustNextButton.Name = "CustNextButton";
+			this.CustNextButton.Text = "▶";
+			this.CustNextButton.UseVisualStyleBackColor = true;
+			this.CustNextButton.TabIndex = 146;
+			//
+			// CustBottomButton
+			//
+			this.CustBottomButton.Location = new System.Drawing.Point(1040, 6);
+			this.CustBottomButton.Size = new System.Drawing.Size(100, 30);
+			this.CustBottomButton.Name = "CustBottomButton";
+			this.CustBottomButton.Text = "▶|";
+			this.CustBottomButton.UseVisualStyleBackColor = true;
+			this.CustBottomButton.TabIndex = 147;
+			//
+			// CustCountLabel
+			//
+			this.CustCountLabel.Location = new System.Drawing.Point(6, 42);
+			this.CustCountLabel.Size = new System.Drawing.Size(120, 23);
+			this.CustCountLabel.Name = "CustCountLabel";
+			this.CustCountLabel.Text = "";
+			this.CustCountLabel.TabIndex = 148;
+			//
+			// WarnNoneCustNoLabel
+			//
+			this.WarnNoneCustNoLabel.Location = new System.Drawing.Point(132, 42);
+			this.WarnNoneCustNoLabel.Size = new System.Drawing.Size(120, 23);
+			this.WarnNoneCustNoLabel.Name = "WarnNoneCustNoLabel";
+			this.WarnNoneCustNoLabel.Text = "";
+			this.WarnNoneCustNoLabel.TabIndex = 149;
+			//
+			// ErrorLabel
+			//
+			this.ErrorLabel.Location = new System.Drawing.Point(258, 42);
+			this.ErrorLabel.Size = new System.Drawing.Size(120, 23);
+			this.ErrorLabel.Name = "ErrorLabel";
+			this.ErrorLabel.Text = "";
+			this.ErrorLabel.TabIndex = 150;
+			//
+			// HospButton
+			//
+			this.HospButton.Location = new System.Drawing.Point(384, 42);
+			this.HospButton.Size = new System.Drawing.Size(100, 30);
+			this.HospButton.Name = "HospButton";
+			this.HospButton.Text = "入院";
+			this.HospButton.UseVisualStyleBackColor = true;
+			this.HospButton.TabIndex = 151;
+			//
+			// ReserveRegisterButton
+			//
+			this.ReserveRegisterButton.Location = new System.Drawing.Point(490, 42);
+			this.ReserveRegisterButton.Size = new System.Drawing.Size(100, 30);
+			this.ReserveRegisterButton.Name = "ReserveRegisterButton";
+			this.ReserveRegisterButton.Text = "予約";
+			this.ReserveRegisterButton.UseVisualStyleBackColor = true;
+			this.ReserveRegisterButton.TabIndex = 152;
+			//
+			// RewriteCardButton
+			//
+			this.RewriteCardButton.Location = new System.Drawing.Point(596, 42);
+			this.RewriteCardButton.Size = new System.Drawing.Size(100, 30);
+			this.RewriteCardButton.Name = "RewriteCardButton";
+			this.RewriteCardButton.Text = "カード印刷";
+			this.RewriteCardButton.UseVisualStyleBackColor = true;
+			this.RewriteCardButton.TabIndex = 153;
+			//
+			// CarestreamButton
+			//
+			this.CarestreamButton.Location = new System.Drawing.Point(702, 42);
+			this.CarestreamButton.Size = new System.Drawing.Size(100, 30);
+			this.CarestreamButton.Name = "CarestreamButton";
+			this.CarestreamButton.Text = "画像";
+			this.CarestreamButton.UseVisualStyleBackColor = true;
+			this.CarestreamButton.TabIndex = 154;
+			//
+			// DummyButton
+			//
+			this.DummyButton.Location = new System.Drawing.Point(808, 42);
+			this.DummyButton.Size = new System.Drawing.Size(100, 30);
+			this.DummyButton.Name = "DummyButton";
+			this.DummyButton.Text = "";
+			this.DummyButton.UseVisualStyleBackColor = true;
+			this.DummyButton.TabIndex = 155;
+			//
+			// CustDataPanel
+			//
+			this.CustDataPanel.Controls.Add(this.MailLabel);
+			this.CustDataPanel.Controls.Add(this.AddressPanel);
+			this.CustDataPanel.Controls.Add(this.CustNamePanel);
+			this.CustDataPanel.Controls.Add(this.Label81Caption);
+			this.CustDataPanel.Controls.Add(this.Dm2TitleLabel);
+			this.CustDataPanel.Controls.Add(this.Dm1TitleLabel);
+			this.CustDataPanel.Controls.Add(this.CustDelMovButton);
+			this.CustDataPanel.Controls.Add(this.CustEditButton);
+			this.CustDataPanel.Controls.Add(this.CustNewButton);
+			this.CustDataPanel.Controls.Add(this.Label97Caption);
+			this.CustDataPanel.Controls.Add(this.Label98Caption);
+			this.CustDataPanel.Controls.Add(this.CustMemoPanel);
+			this.CustDataPanel.Controls.Add(this.TelPanel);
+			this.CustDataPanel.Controls.Add(this.TypeCustLabel);
+			this.CustDataPanel.Controls.Add(this.CustDm2Label);
+			this.CustDataPanel.Controls.Add(this.CustDm1Label);
+			this.CustDataPanel.Controls.Add(this.LastVisitPanel);
+			this.CustDataPanel.Controls.Add(this.Label9Caption);
+			this.CustDataPanel.Controls.Add(this.AccrualsPanel);
+			this.CustDataPanel.Controls.Add(this.Label16Caption);
+			this.CustDataPanel.Controls.Add(this.CustomerNoLabel);
+			this.CustDataPanel.Controls.Add(this.UserDate1Panel);
+			this.CustDataPanel.Controls.Add(this.CustomerNoTextBox);
+			this.CustDataPanel.Location = new System.Drawing.Point(6, 78);
+			this.CustDataPanel.Size = new System.Drawing.Size(582, 500);
+			this.CustDataPanel.Name = "CustDataPanel";
+			this.CustDataPanel.TabIndex = 156;
+			//
+			// FaceImagePanel
+			//
+			this.FaceImagePanel.Controls.Add(this.FaceImageNextButton);
+			this.FaceImagePanel.Controls.Add(this.FaceImagePrevButton);
+			this.FaceImagePanel.Location = new System.Drawing.Point(594, 78);
+			this.FaceImagePanel.Size = new System.Drawing.Size(224, 48);
+			this.FaceImagePanel.Name = "FaceImagePanel";
+			this.FaceImagePanel.TabIndex = 157;
+			//
+			// DelFaceImageButton
+			//
+			this.DelFaceImageButton.Location = new System.Drawing.Point(824, 78);
+			this.DelFaceImageButton.Size = new System.Drawing.Size(100, 30);
+			this.DelFaceImageButton.Name = "DelFaceImageButton";
+			this.DelFaceImageButton.Text = "削除";
+			this.DelFaceImageButton.UseVisualStyleBackColor = true;
+			this.DelFaceImageButton.TabIndex = 158;
+			//
+			// ShootDateLabel
+			//
+			this.ShootDateLabel.Location = new System.Drawing.Point(930, 78);
+			this.ShootDateLabel.Size = new System.Drawing.Size(120, 23);
+			this.ShootDateLabel.Name = "ShootDateLabel";
+			this.ShootDateLabel.Text = "";
+			this.ShootDateLabel.TabIndex = 159;
+			//
+			// RegistDateLabel
+			//
+			this.RegistDateLabel.Location = new System.Drawing.Point(1056, 78);
+			this.RegistDateLabel.Size = new System.Drawing.Size(120, 23);
+			this.RegistDateLabel.Name = "RegistDateLabel";
+			this.RegistDateLabel.Text = "";
+			this.RegistDateLabel.TabIndex = 160;
+			//
+			// MainPanel
+			//
+			this.MainPanel.Controls.Add(this.Label4Caption);
+			this.MainPanel.Controls.Add(this.LabelEx7Caption);
+			this.MainPanel.Controls.Add(this.Diagnosis1Label);
+			this.MainPanel.Controls.Add(this.LabelEx6Caption);
+			this.MainPanel.Controls.Add(this.LabelEx2Caption);
+			this.MainPanel.Controls.Add(this.Diagnosis2Label);
+			this.MainPanel.Controls.Add(this.LabelEx21Caption);
+			this.MainPanel.Controls.Add(this.LabelEx14Caption);
+			this.MainPanel.Controls.Add(this.VacChkNextDateLabel);
+			this.MainPanel.Controls.Add(this.VacChkDateLabel);
+			this.MainPanel.Controls.Add(this.VacChkNameLabel);
+			this.MainPanel.Controls.Add(this.Vac1NameFrameLabel);
+			this.MainPanel.Controls.Add(this.Vac2NameFrameLabel);
+			this.MainPanel.Controls.Add(this.InsLimitDateLabel);
+			this.MainPanel.Controls.Add(this.InsNoLabel);
+			this.MainPanel.Controls.Add(this.Label64Caption);
+			this.MainPanel.Controls.Add(this.InsNameLabel);
+			this.MainPanel.Controls.Add(this.HospLabel);
+			this.MainPanel.Controls.Add(this.NyoResultLabel);
+			this.MainPanel.Controls.Add(this.NyoDateLabel);
+			this.MainPanel.Controls.Add(this.NyoCapLabel);
+			this.MainPanel.Controls.Add(this.OutorderResultLabel);
+			this.MainPanel.Controls.Add(this.OutorderDateLabel);
+			this.MainPanel.Controls.Add(this.LabelEx1Caption);
+			this.MainPanel.Controls.Add(this.ConsultDate1Label);
+			this.MainPanel.Controls.Add(this.Attending1Label);
+			this.MainPanel.Controls.Add(this.ConsultDate3Label);
+			this.MainPanel.Controls.Add(this.Attending3Label);
+			this.MainPanel.Controls.Add(this.ConsultDate2Label);
+			this.MainPanel.Controls.Add(this.Attending2Label);
+			this.MainPanel.Controls.Add(this.ConsultMemo3Label);
+			this.MainPanel.Controls.Add(this.ConsultMemo1Label);
+			this.MainPanel.Controls.Add(this.ConsultMemo2Label);
+			this.MainPanel.Controls.Add(this.Anamnesia1Label);
+			this.MainPanel.Controls.Add(this.Anamnesia2Label);
+			this.MainPanel.Controls.Add(this.Anamnesia3Label);
+			this.MainPanel.Controls.Add(this.BenResultLabel);
+			this.MainPanel.Controls.Add(this.BenDateLabel);
+			this.MainPanel.Controls.Add(this.BenCapLabel);
+			this.MainPanel.Controls.Add(this.Label5Caption);
+			this.MainPanel.Location = new System.Drawing.Point(6, 584);
+			this.MainPanel.Size = new System.Drawing.Size(516, 302);
+			this.MainPanel.Name = "MainPanel";
+			this.MainPanel.TabIndex = 161;
+			//
+			// PetListPanel
+			//
+			this.PetListPanel.Controls.Add(this.PetCountLabel);
+			this.PetListPanel.Controls.Add(this.NoneAlivePetLabel);
+			this.PetListPanel.Controls.Add(this.PetListGrid);
+			this.PetListPanel.Controls.Add(this.DispDeadCheckBox);
+			this.PetListPanel.Location = new System.Drawing.Point(528, 584);
+			this.PetListPanel.Size = new System.Drawing.Size(544, 247);
+			this.PetListPanel.Name = "PetListPanel";
+			this.PetListPanel.TabIndex = 162;
+			//
+			// DockingTab
+			//
+			this.DockingTab.Controls.Add(this.DockingTabPage1);
+			this.DockingTab.Controls.Add(this.DockingTabPage3);
+			this.DockingTab.Controls.Add(this.DockingTabPage2);
+			this.DockingTab.Location = new System.Drawing.Point(6, 892);
+			this.DockingTab.Size = new System.Drawing.Size(600, 566);
+			this.DockingTab.Name = "DockingTab";
+			this.DockingTab.TabIndex = 163;
+			//
+			// StatusGroupBox
+			//
+			this.StatusGroupBox.Controls.Add(this.Label1Caption);
+			this.StatusGroupBox.Controls.Add(this.Label2Caption);
+			this.StatusGroupBox.Controls.Add(this.StatusPanel);
+			this.StatusGroupBox.Location = new System.Drawing.Point(612, 892);
+			this.StatusGroupBox.Size = new System.Drawing.Size(534, 139);
+			this.StatusGroupBox.Name = "StatusGroupBox";
+			this.StatusGroupBox.Text = "状態";
+			this.StatusGroupBox.TabIndex = 164;
+			//
+			// TabooPanel
+			//
+			this.TabooPanel.Controls.Add(this.TabooLabel);
+			this.TabooPanel.Controls.Add(this.TitleTabooLabel);
+			this.TabooPanel.Controls.Add(this.TabooInfoLabel);
+			this.TabooPanel.Location = new System.Drawing.Point(6, 1440);
+			this.TabooPanel.Size = new System.Drawing.Size(390, 41);
+			this.TabooPanel.Name = "TabooPanel";
+			this.TabooPanel.TabIndex = 165;
 			//
 			// FormCustInfo
 			//
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None;
-			this.ClientSize = new System.Drawing.Size(1280, 720);
-			this.Controls.Add(this.Label4Caption);
-			this.Controls.Add(this.LabelEx7Caption);
-			this.Controls.Add(this.Diagnosis1Label);
-			this.Controls.Add(this.LabelEx6Caption);
-			this.Controls.Add(this.LabelEx2Caption);
-			this.Controls.Add(this.Diagnosis2Label);
-			this.Controls.Add(this.LabelEx21Caption);
-			this.Controls.Add(this.LabelEx14Caption);
-			this.Controls.Add(this.CashierLabel);
-			this.Controls.Add(this.ApprovalNoRateLabel);
-			this.Controls.Add(this.PaymentInsLabel);
-			this.Controls.Add(this.CardCorpLabel);
-			this.Controls.Add(this.CapCardLabel);
-			this.Controls.Add(this.PaymentCardLabel);
-			this.Controls.Add(this.TitleUnpaidLabel);
-			this.Controls.Add(this.PaymentUnpaidLabel);
-			this.Controls.Add(this.PaymentCashLabel);
-			this.Controls.Add(this.DockingTab);
+			this.ClientSize = new System.Drawing.Size(1188, 720);
+			this.AutoScroll = true;
 			this.Controls.Add(this.TitleLabel);
-			this.Controls.Add(this.MainPanel);
-			this.Controls.Add(this.HospButton);
-			this.Controls.Add(this.Label1Caption);
-			this.Controls.Add(this.VisitorStatusLabel);
-			this.Controls.Add(this.ColorBlock100000Label);
-			this.Controls.Add(this.ColorBlock10000Label);
-			this.Controls.Add(this.ColorBlock1000Label);
-			this.Controls.Add(this.ColorBlock100Label);
-			this.Controls.Add(this.ColorBlock10Label);
+			this.Controls.Add(this.SearchTextBox);
+			this.Controls.Add(this.SearchButton);
 			this.Controls.Add(this.SearchLeftTabButton);
-			this.Controls.Add(this.StatusGroupBox);
-			this.Controls.Add(this.Label2Caption);
-			this.Controls.Add(this.TabooPanel);
-			this.Controls.Add(this.PaymentTotalLabel);
-			this.Controls.Add(this.CustCountLabel);
-			this.Controls.Add(this.PetCountLabel);
-			this.Controls.Add(this.CarestreamButton);
-			this.Controls.Add(this.NoneAlivePetLabel);
-			this.Controls.Add(this.WarnNoneCustNoLabel);
-			this.Controls.Add(this.CustBottomButton);
-			this.Controls.Add(this.CustNextButton);
-			this.Controls.Add(this.CustPrevButton);
 			this.Controls.Add(this.CustTopButton);
-			this.Controls.Add(this.InfoProductAccountLabel);
-			this.Controls.Add(this.InfoProductSalesHistoryLabel);
-			this.Controls.Add(this.DmyAccountButton);
-			this.Controls.Add(this.DmySalesHistoryButton);
-			this.Controls.Add(this.TitleTabooLabel);
-			this.Controls.Add(this.RewriteCardButton);
-			this.Controls.Add(this.PointButton);
+			this.Controls.Add(this.CustPrevButton);
+			this.Controls.Add(this.CustNextButton);
+			this.Controls.Add(this.CustBottomButton);
+			this.Controls.Add(this.CustCountLabel);
+			this.Controls.Add(this.WarnNoneCustNoLabel);
 			this.Controls.Add(this.ErrorLabel);
+			this.Controls.Add(this.HospButton);
+			this.Controls.Add(this.ReserveRegisterButton);
+			this.Controls.Add(this.RewriteCardButton);
+			this.Controls.Add(this.CarestreamButton);
 			this.Controls.Add(this.DummyButton);
-			this.Controls.Add(this.ReprintSpecButton);
-			this.Controls.Add(this.EditCashCreditCardButton);
-			this.Controls.Add(this.MailLabel);
-			this.Controls.Add(this.VacChkNextDateLabel);
-			this.Controls.Add(this.VacChkDateLabel);
-			this.Controls.Add(this.VacChkNameLabel);
-			this.Controls.Add(this.Vac1NameFrameLabel);
-			this.Controls.Add(this.Vac2NameFrameLabel);
-			this.Controls.Add(this.InsLimitDateLabel);
-			this.Controls.Add(this.InsNoLabel);
-			this.Controls.Add(this.Label64Caption);
-			this.Controls.Add(this.InsNameLabel);
-			this.Controls.Add(this.PetListPanel);
 			this.Controls.Add(this.CustDataPanel);
-			this.Controls.Add(this.PostcodeLabel);
-			this.Controls.Add(this.Label81Caption);
-			this.Controls.Add(this.Dm2TitleLabel);
-			this.Controls.Add(this.Dm1TitleLabel);
-			this.Controls.Add(this.CustDelMovButton);
-			this.Controls.Add(this.CustEditButton);
-			this.Controls.Add(this.CustNewButton);
-			this.Controls.Add(this.Label97Caption);
-			this.Controls.Add(this.Label98Caption);
-			this.Controls.Add(this.TypeCustLabel);
-			this.Controls.Add(this.CustDm2Label);
-			this.Controls.Add(this.CustDm1Label);
-			this.Controls.Add(this.Label9Caption);
-			this.Controls.Add(this.TotalPointLabel);
-			this.Controls.Add(this.Label12Caption);
-			this.Controls.Add(this.Label13Caption);
-			this.Controls.Add(this.UnpaidLabel);
-			this.Controls.Add(this.DepositLabel);
-			this.Controls.Add(this.Label16Caption);
-			this.Controls.Add(this.CustomerNoLabel);
-			this.Controls.Add(this.UserDef1DateLabel);
-			this.Controls.Add(this.UserDef1DateNameLabel);
-			this.Controls.Add(this.UserDef1TypeLabel);
-			this.Controls.Add(this.UserDef1TypeNameLabel);
-			this.Controls.Add(this.DispDeadCheckBox);
-			this.Controls.Add(this.DelFaceImageButton);
 			this.Controls.Add(this.FaceImagePanel);
+			this.Controls.Add(this.DelFaceImageButton);
 			this.Controls.Add(this.ShootDateLabel);
 			this.Controls.Add(this.RegistDateLabel);
-			this.Controls.Add(this.SearchButton);
-			this.Controls.Add(this.SearchTextBox);
-			this.Controls.Add(this.CustomerNoTextBox);
-			this.Controls.Add(this.HospLabel);
-			this.Controls.Add(this.NyoResultLabel);
-			this.Controls.Add(this.NyoDateLabel);
-			this.Controls.Add(this.NyoCapLabel);
-			this.Controls.Add(this.OutorderResultLabel);
-			this.Controls.Add(this.OutorderDateLabel);
-			this.Controls.Add(this.LabelEx1Caption);
-			this.Controls.Add(this.ConsultDate1Label);
-			this.Controls.Add(this.Attending1Label);
-			this.Controls.Add(this.ConsultDate3Label);
-			this.Controls.Add(this.Attending3Label);
-			this.Controls.Add(this.ConsultDate2Label);
-			this.Controls.Add(this.Attending2Label);
-			this.Controls.Add(this.ConsultMemo3Label);
-			this.Controls.Add(this.ConsultMemo1Label);
-			this.Controls.Add(this.ConsultMemo2Label);
-			this.Controls.Add(this.Anamnesia1Label);
-			this.Controls.Add(this.Anamnesia2Label);
-			this.Controls.Add(this.Anamnesia3Label);
-			this.Controls.Add(this.BenResultLabel);
-			this.Controls.Add(this.BenDateLabel);
-			this.Controls.Add(this.BenCapLabel);
-			this.Controls.Add(this.ReserveRegisterButton);
-			this.Controls.Add(this.CopySpecDetailButton);
-			this.Controls.Add(this.Label5Caption);
+			this.Controls.Add(this.MainPanel);
+			this.Controls.Add(this.PetListPanel);
+			this.Controls.Add(this.DockingTab);
+			this.Controls.Add(this.StatusGroupBox);
+			this.Controls.Add(this.TabooPanel);
 			this.Name = "FormCustInfo";
 			this.Text = "顧客情報";
 			this.ExtraPanel2.ResumeLayout(false);
@@ -1994,15 +1995,10 @@ namespace EvviZo
 			this.ExtraPanel6.ResumeLayout(false);
 			this.SalesDetailPanel.ResumeLayout(false);
 			this.SalesHistoryPanel.ResumeLayout(false);
-			this.MainPanel.ResumeLayout(false);
-			this.StatusGroupBox.ResumeLayout(false);
 			this.StatusPanel.ResumeLayout(false);
-			this.TabooPanel.ResumeLayout(false);
 			this.ExtraPanel1.ResumeLayout(false);
 			this.ExtraPanel3.ResumeLayout(false);
 			this.AccountPanel.ResumeLayout(false);
-			this.PetListPanel.ResumeLayout(false);
-			this.CustDataPanel.ResumeLayout(false);
 			this.AddressPanel.ResumeLayout(false);
 			this.CustNamePanel.ResumeLayout(false);
 			this.CustMemoPanel.ResumeLayout(false);
@@ -2010,7 +2006,12 @@ namespace EvviZo
 			this.LastVisitPanel.ResumeLayout(false);
 			this.AccrualsPanel.ResumeLayout(false);
 			this.UserDate1Panel.ResumeLayout(false);
+			this.CustDataPanel.ResumeLayout(false);
 			this.FaceImagePanel.ResumeLayout(false);
+			this.MainPanel.ResumeLayout(false);
+			this.PetListPanel.ResumeLayout(false);
+			this.StatusGroupBox.ResumeLayout(false);
+			this.TabooPanel.ResumeLayout(false);
 			this.ResumeLayout(false);
 		}
 
@@ -2109,6 +2110,69 @@ namespace EvviZo
 			WarnNoneCustNoLabel.Visible = false;
 			CustEditButton.Enabled = true;
 			CustDelMovButton.Enabled = true;
+			ShowSpecList(customer_no);
+			ShowSalesHistory();
+		}
+
+		// 売上履歴（表示中の顧客の売上）
+		private void ShowSalesHistory()
+		{
+			nrh = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + Conversions.ToString(nqt.w) + (string)global::g.kk.yqa(), global::w.ac.Q))
+				{
+					adapter.Fill(nrh);
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				nrh = new DataTable();
+				ProjectData.ClearProjectError();
+			}
+			FillGrid(SalesGrid, nrh);
+		}
+
+		// 会計の明細一覧（未精算の明細、w7 が読む）
+		private void ShowSpecList(string customer_no)
+		{
+			try
+			{
+				w7(customer_no);
+				nrg = nre;
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				nrg = new DataTable();
+				ProjectData.ClearProjectError();
+			}
+			FillGrid(SpecGrid, nrg);
+		}
+
+		// 表の内容を列名ごと表に入れる
+		private static void FillGrid(C1FlexGrid grid, DataTable table)
+		{
+			grid.Rows.Count = grid.Rows.Fixed;
+			grid.Cols.Count = grid.Cols.Fixed + table.Columns.Count;
+			for (int col = 0; col < table.Columns.Count; col++)
+			{
+				grid.Cols[grid.Cols.Fixed + col].Name = table.Columns[col].ColumnName;
+				if (grid.Rows.Fixed > 0)
+				{
+					grid[0, grid.Cols.Fixed + col] = table.Columns[col].ColumnName;
+				}
+			}
+			foreach (DataRow data in table.Rows)
+			{
+				int row = grid.Rows.Count;
+				grid.Rows.Count = row + 1;
+				for (int col = 0; col < table.Columns.Count; col++)
+				{
+					grid[row, grid.Cols.Fixed + col] = data[col];
+				}
+			}
 		}
 
 		/// <summary>
@@ -2459,7 +2523,7 @@ namespace EvviZo
 		// 会計の明細一覧を読み直す
 		private void wh(string customer_no)
 		{
-			SetPetsDetail(customer_no);
+			ShowSpecList(customer_no);
 		}
 
 		// カルテを開く
@@ -2712,9 +2776,9 @@ namespace EvviZo
 			}
 		}
 
-		private void PetListGrid_BeforeRowColChange(object sender, RangeEventArgs e)
+		private void PetListGrid_BeforeRowColChange(object sender, RowColEventArgs e)
 		{
-			G(sender, e);
+			ntd = false;
 		}
 
 		private void PetListGrid_SelChange(object sender, EventArgs e)

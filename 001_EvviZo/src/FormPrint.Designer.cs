@@ -914,7 +914,6 @@ namespace EvviZo
         // 
         tabctrl_setting.AccessibleDescription = "";
         tabctrl_setting.AccessibleName = "";
-        tabctrl_setting.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink;
         tabctrl_setting.BackColor = System.Drawing.Color.FromArgb((int)64, 0, 0);
         tabctrl_setting.Controls.Add(tab_generalsetting);
         tabctrl_setting.Controls.Add(tab_printsetting);

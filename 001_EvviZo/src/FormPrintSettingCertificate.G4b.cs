@@ -1404,5 +1404,40 @@ namespace EvviZo
 		private void tbx_ky_number_Leave(object sender, EventArgs e)
 		{
 		}
+
+		/// <summary>
+		/// Opened from the karte with the record's doctor and flag only: the customer and the pet
+		/// are the karte's own.
+		/// </summary>
+		internal FormPrintSettingCertificate(int job_title, string strDir, bool flg_injection_no)
+			: this(job_title, strDir, "", flg_injection_no, global::a.ab.Forms.MDIParentStart.childFormConsultHistory.Settings, global::a.ab.Forms.MDIParentStart.childFormConsultHistory.mta)
+		{
+		}
+
+		// The names the karte's print step reads for the chosen printer and page settings.
+		internal Label vqy
+		{
+			get { return lbl_prt_name; }
+		}
+
+		internal string puk
+		{
+			get { return paper_name; }
+		}
+
+		internal string pun
+		{
+			get { return print_msource; }
+		}
+
+		internal string pul
+		{
+			get { return print_landscape; }
+		}
+
+		internal string pum
+		{
+			get { return print_color; }
+		}
 	}
 }

@@ -12,7 +12,6 @@ using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.Win32;
 using C1.Win.C1Chart;
-using VFDDISP_ClassLibrary;
 namespace EvviZo
 {
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]

@@ -356,5 +356,27 @@ namespace EvviZo
 		private void Ni(object sender, EventArgs e)
 		{
 		}
+
+		// Builds the controls (the constructor's call).
+		private void xbx()
+		{
+			InitializeComponent();
+		}
+
+		/// <summary>
+		/// The registry target of the sheet type chosen in cbbx_sheettype: the first, second or third sheet.
+		/// </summary>
+		private string i()
+		{
+			switch (cbbx_sheettype.SelectedIndex)
+			{
+				case 1:
+					return m_sheet_target2;
+				case 2:
+					return m_sheet_target3;
+				default:
+					return global::w.ac.oj;
+			}
+		}
 	}
 }

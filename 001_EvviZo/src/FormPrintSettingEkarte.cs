@@ -14,7 +14,6 @@ using System.Windows.Forms;
 using System.Threading;
 using Microsoft.Win32;
 using C1.Win.C1Chart;
-using VFDDISP_ClassLibrary;
 namespace EvviZo
 {
     public partial class FormPrintSettingEkarte : Form
@@ -65,7 +64,7 @@ namespace EvviZo
                 // Input margins are in millimetres. Margins takes hundredths of an inch, so each
                 // value is divided by 0.254 and rounded. Example: 10 mm / 0.254 = 39.37, which
                 // becomes 39.
-                case global::w.ac.A4PORT:
+                case string key_ when key_ == global::w.ac.A4PORT:
                     {
                         // A4の全幅
                         double a4w_font = setleft / 56.7;
@@ -137,7 +136,7 @@ namespace EvviZo
             string temp_stn = "";
             switch (target ?? "")
             {
-                case global::w.ac.oj:
+                case string key_ when key_ == global::w.ac.oj:
                 case var @case when @case == m_sheet_target2:
                 case var case1 when case1 == m_sheet_target3:
                     {
@@ -172,7 +171,7 @@ namespace EvviZo
             {
                 switch (target ?? "")
                 {
-                    case global::w.ac.oj:
+                    case string key_ when key_ == global::w.ac.oj:
                         {
                             temp_stn = (string)g.kk.abes();
                             break;
@@ -261,7 +260,7 @@ namespace EvviZo
                 string temp_stn = "";
                 switch (target ?? "")
                 {
-                    case global::w.ac.oj:
+                    case string key_ when key_ == global::w.ac.oj:
                     case var @case when @case == m_sheet_target2:
                     case var case1 when case1 == m_sheet_target3:
                         {
@@ -294,7 +293,7 @@ namespace EvviZo
                 string temp_stn = "";
                 switch (target ?? "")
                 {
-                    case global::w.ac.oj:
+                    case string key_ when key_ == global::w.ac.oj:
                         {
                             temp_stn = (string)g.kk.abeo();
                             break;

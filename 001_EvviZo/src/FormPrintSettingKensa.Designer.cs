@@ -2,8 +2,6 @@ using Microsoft.VisualBasic;
 using System.Diagnostics;
  using System.Windows.Forms;
 
-using MvbFrame;
- using MvbControls;
 using EvviZo;
 
 namespace EvviZo
@@ -22,7 +20,7 @@ namespace EvviZo
             base.Dispose(disposing);
         }
         #region コードジェネレータ
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Button btn_cancel {
             get { return _btn_cancel; }
             set {
@@ -36,7 +34,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.Button _btn_cancel;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Button btn_next {
             get { return _btn_next; }
             set {
@@ -50,37 +48,37 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.Button _btn_next;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_kn_history {
             get { return _pnl_kn_history; }
             set { _pnl_kn_history = value; }
         }
         private System.Windows.Forms.Panel _pnl_kn_history;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.GroupBox gbx_typical {
             get { return _gbx_typical; }
             set { _gbx_typical = value; }
         }
         private System.Windows.Forms.GroupBox _gbx_typical;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.RadioButton rbtn_typical3 {
             get { return _rbtn_typical3; }
             set { _rbtn_typical3 = value; }
         }
         private System.Windows.Forms.RadioButton _rbtn_typical3;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.RadioButton rbtn_typical2 {
             get { return _rbtn_typical2; }
             set { _rbtn_typical2 = value; }
         }
         private System.Windows.Forms.RadioButton _rbtn_typical2;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.RadioButton rbtn_typical1 {
             get { return _rbtn_typical1; }
             set { _rbtn_typical1 = value; }
         }
         private System.Windows.Forms.RadioButton _rbtn_typical1;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Label Label1 {
             get { return _Label1; }
             set { _Label1 = value; }

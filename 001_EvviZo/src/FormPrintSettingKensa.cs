@@ -1,8 +1,6 @@
 using System;
 using Microsoft.VisualBasic;
 using System.Windows.Forms;
-using MvbFrame;
-using MvbControls;
  using EvviZo;
 
 namespace EvviZo

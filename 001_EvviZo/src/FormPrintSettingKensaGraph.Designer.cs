@@ -2,8 +2,6 @@ using Microsoft.VisualBasic;
 using System.Diagnostics;
  using System.Windows.Forms;
 
-using MvbFrame;
-using MvbControls;
 
 namespace EvviZo
 {
@@ -22,13 +20,13 @@ namespace EvviZo
         }
         #region コードジェネレータ
 
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Panel pnl_kn_history {
             get { return _pnl_kn_history; }
             set { _pnl_kn_history = value; }
         }
         private System.Windows.Forms.Panel _pnl_kn_history;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Button btn_next {
             get { return _btn_next; }
             set {
@@ -42,7 +40,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.Button _btn_next;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.Button btn_cancel {
             get { return _btn_cancel; }
             set {
@@ -56,13 +54,13 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.Button _btn_cancel;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.GroupBox gbx_attending {
             get { return _gbx_attending; }
             set { _gbx_attending = value; }
         }
         private System.Windows.Forms.GroupBox _gbx_attending;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.CheckBox cbx_job_title {
             get { return _cbx_job_title; }
             set {
@@ -76,7 +74,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.CheckBox _cbx_job_title;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.RadioButton rbtn_attending {
             get { return _rbtn_attending; }
             set {
@@ -90,7 +88,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.RadioButton _rbtn_attending;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.RadioButton rbtn_director {
             get { return _rbtn_director; }
             set {
@@ -104,7 +102,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.RadioButton _rbtn_director;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.ComboBox cbbx_attending {
             get { return _cbbx_attending; }
             set {
@@ -118,7 +116,7 @@ namespace EvviZo
             }
         }
         private System.Windows.Forms.ComboBox _cbbx_attending;
-        [System.Diagnostics.DebuggerStepThrough()]
+        [System.Diagnostics.DebuggerNonUserCode()]
         internal System.Windows.Forms.CheckBox cbx_print_dupe {
             get { return _cbx_print_dupe; }
             set { _cbx_print_dupe = value; }

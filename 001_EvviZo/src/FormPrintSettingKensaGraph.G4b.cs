@@ -131,5 +131,23 @@ namespace EvviZo
 		private void FormPrintSettingKensaGraph_Load(object sender, EventArgs e)
 		{
 		}
+
+		// 院長: the list offers the director first, then the veterinarians.
+		private void rbtn_director_Changed(object sender, EventArgs e)
+		{
+			if (rbtn_director.Checked)
+			{
+				setAttendingSelector(cbbx_attending, false);
+			}
+		}
+
+		// 担当: the list offers the whole staff.
+		private void rbtn_attending_Changed(object sender, EventArgs e)
+		{
+			if (rbtn_attending.Checked)
+			{
+				setAttendingSelector(cbbx_attending, true);
+			}
+		}
 	}
 }

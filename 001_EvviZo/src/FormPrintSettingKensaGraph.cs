@@ -3,9 +3,8 @@ using System.Collections.Generic;
 using Microsoft.VisualBasic;
 using System.Windows.Forms;
 
-using MvbFrame;
-using MvbControls;
 using EvviZo;
+using main = w.ag;
 
 namespace EvviZo
 {

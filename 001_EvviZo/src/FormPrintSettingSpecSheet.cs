@@ -13,6 +13,8 @@ using System.Runtime.CompilerServices;
 using System.Text;
 using System.Windows.Forms;
 using C1.Win.C1Input;
+using SpecSheetData = w.ah;
+using VisitRow = System.Data.DataRow;
 
 namespace EvviZo
 {

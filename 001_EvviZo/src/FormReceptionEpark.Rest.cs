@@ -45,7 +45,9 @@ namespace EvviZo
 				try {
 					adapter.Fill(all);
 				} catch (Exception ex) {
-					System.Windows.Forms.MessageBox.Show(ex.Message, ((string)global::g.kk.aaca()));
+					// Written to the run log, not shown: a message box here would re-activate the
+					// screen and reload again.
+					global::w.e.xho(ex.Message);
 				}
 			}
 			m_vTblVisitorList_All = all;

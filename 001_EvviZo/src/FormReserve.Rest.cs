@@ -42,7 +42,9 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                // Written to the run log, not shown: a message box here would re-activate the
+                // screen and refresh again.
+                global::w.e.xho(ex.Message);
             }
             CT4IC_ReserveListReload();
             ShowToDo(calendarlarge.SelectedDay);

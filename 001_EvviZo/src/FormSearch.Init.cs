@@ -138,7 +138,7 @@ namespace EvviZo
 			//
 			// btn_search_simple
 			//
-			this.ButtonSearch_Simple.Location = new System.Drawing.Point(114, 8);
+			this.ButtonSearch_Simple.Location = new System.Drawing.Point(8, 8);
 			this.ButtonSearch_Simple.Name = "btn_search_simple";
 			this.ButtonSearch_Simple.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearch_Simple.UseVisualStyleBackColor = true;
@@ -146,125 +146,125 @@ namespace EvviZo
 			//
 			// tbx_searchword_simple
 			//
-			this.TextBoxSearchWord_Simple.Location = new System.Drawing.Point(220, 8);
+			this.TextBoxSearchWord_Simple.Location = new System.Drawing.Point(114, 8);
 			this.TextBoxSearchWord_Simple.Name = "tbx_searchword_simple";
 			this.TextBoxSearchWord_Simple.Size = new System.Drawing.Size(150, 23);
 			//
 			// Label1
 			//
-			this.LabelSearchWord.Location = new System.Drawing.Point(376, 8);
+			this.LabelSearchWord.Location = new System.Drawing.Point(270, 8);
 			this.LabelSearchWord.Name = "Label1";
 			this.LabelSearchWord.Size = new System.Drawing.Size(120, 20);
 			this.LabelSearchWord.Text = "";
 			//
 			// cbx_sex
 			//
-			this.CheckboxSex.Location = new System.Drawing.Point(502, 8);
+			this.CheckboxSex.Location = new System.Drawing.Point(8, 8);
 			this.CheckboxSex.Name = "cbx_sex";
 			this.CheckboxSex.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxSex.Text = "Sex";
 			//
 			// cbx_hedge_no
 			//
-			this.CheckboxHedgeNo.Location = new System.Drawing.Point(648, 8);
+			this.CheckboxHedgeNo.Location = new System.Drawing.Point(154, 8);
 			this.CheckboxHedgeNo.Name = "cbx_hedge_no";
 			this.CheckboxHedgeNo.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxHedgeNo.Text = "Hedge no";
 			//
 			// cbx_custmemo
 			//
-			this.CheckBox1.Location = new System.Drawing.Point(794, 8);
+			this.CheckBox1.Location = new System.Drawing.Point(300, 8);
 			this.CheckBox1.Name = "cbx_custmemo";
 			this.CheckBox1.Size = new System.Drawing.Size(140, 22);
 			this.CheckBox1.Text = "Custmemo";
 			//
 			// cbx_petmemo
 			//
-			this.CheckboxPetmemo.Location = new System.Drawing.Point(8, 44);
+			this.CheckboxPetmemo.Location = new System.Drawing.Point(8, 36);
 			this.CheckboxPetmemo.Name = "cbx_petmemo";
 			this.CheckboxPetmemo.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxPetmemo.Text = "Petmemo";
 			//
 			// cbx_breed
 			//
-			this.CheckboxBreed.Location = new System.Drawing.Point(154, 44);
+			this.CheckboxBreed.Location = new System.Drawing.Point(154, 36);
 			this.CheckboxBreed.Name = "cbx_breed";
 			this.CheckboxBreed.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxBreed.Text = "Breed";
 			//
 			// cbx_tel
 			//
-			this.CheckboxTel.Location = new System.Drawing.Point(300, 44);
+			this.CheckboxTel.Location = new System.Drawing.Point(300, 36);
 			this.CheckboxTel.Name = "cbx_tel";
 			this.CheckboxTel.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxTel.Text = "Tel";
 			//
 			// cbx_microchipid
 			//
-			this.CheckboxMicroChipId.Location = new System.Drawing.Point(446, 44);
+			this.CheckboxMicroChipId.Location = new System.Drawing.Point(8, 64);
 			this.CheckboxMicroChipId.Name = "cbx_microchipid";
 			this.CheckboxMicroChipId.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxMicroChipId.Text = "Microchipid";
 			//
 			// cbx_kind
 			//
-			this.CheckboxKind.Location = new System.Drawing.Point(592, 44);
+			this.CheckboxKind.Location = new System.Drawing.Point(154, 64);
 			this.CheckboxKind.Name = "cbx_kind";
 			this.CheckboxKind.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxKind.Text = "Kind";
 			//
 			// cbx_address
 			//
-			this.CheckboxAddress.Location = new System.Drawing.Point(738, 44);
+			this.CheckboxAddress.Location = new System.Drawing.Point(300, 64);
 			this.CheckboxAddress.Name = "cbx_address";
 			this.CheckboxAddress.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxAddress.Text = "Address";
 			//
 			// cbx_rabies_no
 			//
-			this.CheckBox13.Location = new System.Drawing.Point(8, 72);
+			this.CheckBox13.Location = new System.Drawing.Point(8, 92);
 			this.CheckBox13.Name = "cbx_rabies_no";
 			this.CheckBox13.Size = new System.Drawing.Size(140, 22);
 			this.CheckBox13.Text = "Rabies no";
 			//
 			// cbx_petname
 			//
-			this.CheckboxPetname.Location = new System.Drawing.Point(154, 72);
+			this.CheckboxPetname.Location = new System.Drawing.Point(154, 92);
 			this.CheckboxPetname.Name = "cbx_petname";
 			this.CheckboxPetname.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxPetname.Text = "Petname";
 			//
 			// cbx_custname
 			//
-			this.CheckboxCustname.Location = new System.Drawing.Point(300, 72);
+			this.CheckboxCustname.Location = new System.Drawing.Point(300, 92);
 			this.CheckboxCustname.Name = "cbx_custname";
 			this.CheckboxCustname.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxCustname.Text = "Custname";
 			//
 			// cbx_karte_no
 			//
-			this.CheckboxKarteno.Location = new System.Drawing.Point(446, 72);
+			this.CheckboxKarteno.Location = new System.Drawing.Point(8, 120);
 			this.CheckboxKarteno.Name = "cbx_karte_no";
 			this.CheckboxKarteno.Size = new System.Drawing.Size(140, 22);
 			this.CheckboxKarteno.Text = "Karte no";
 			//
 			// cbx_customer_no
 			//
-			this.CheckBoxCustomerNo.Location = new System.Drawing.Point(592, 72);
+			this.CheckBoxCustomerNo.Location = new System.Drawing.Point(154, 120);
 			this.CheckBoxCustomerNo.Name = "cbx_customer_no";
 			this.CheckBoxCustomerNo.Size = new System.Drawing.Size(140, 22);
 			this.CheckBoxCustomerNo.Text = "Customer no";
 			//
 			// Label2
 			//
-			this.LabelCaptionCheckboxenOnOff.Location = new System.Drawing.Point(738, 72);
+			this.LabelCaptionCheckboxenOnOff.Location = new System.Drawing.Point(396, 8);
 			this.LabelCaptionCheckboxenOnOff.Name = "Label2";
 			this.LabelCaptionCheckboxenOnOff.Size = new System.Drawing.Size(120, 20);
 			this.LabelCaptionCheckboxenOnOff.Text = "";
 			//
 			// btn_enable_checkboxes
 			//
-			this.ButtonEnablecheckboxes.Location = new System.Drawing.Point(8, 100);
+			this.ButtonEnablecheckboxes.Location = new System.Drawing.Point(522, 8);
 			this.ButtonEnablecheckboxes.Name = "btn_enable_checkboxes";
 			this.ButtonEnablecheckboxes.Size = new System.Drawing.Size(100, 30);
 			this.ButtonEnablecheckboxes.UseVisualStyleBackColor = true;
@@ -272,13 +272,27 @@ namespace EvviZo
 			//
 			// pnl_checkboxes
 			//
-			this.PanelCheckboxes.Location = new System.Drawing.Point(114, 100);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxSex);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxHedgeNo);
+			this.PanelCheckboxes.Controls.Add(this.CheckBox1);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxPetmemo);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxBreed);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxTel);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxMicroChipId);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxKind);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxAddress);
+			this.PanelCheckboxes.Controls.Add(this.CheckBox13);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxPetname);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxCustname);
+			this.PanelCheckboxes.Controls.Add(this.CheckboxKarteno);
+			this.PanelCheckboxes.Controls.Add(this.CheckBoxCustomerNo);
+			this.PanelCheckboxes.Location = new System.Drawing.Point(8, 44);
 			this.PanelCheckboxes.Name = "pnl_checkboxes";
-			this.PanelCheckboxes.Size = new System.Drawing.Size(460, 40);
+			this.PanelCheckboxes.Size = new System.Drawing.Size(460, 150);
 			//
 			// btn_reserve_lefttab
 			//
-			this.ButtonReserveAtLeftTabArea.Location = new System.Drawing.Point(580, 100);
+			this.ButtonReserveAtLeftTabArea.Location = new System.Drawing.Point(114, 8);
 			this.ButtonReserveAtLeftTabArea.Name = "btn_reserve_lefttab";
 			this.ButtonReserveAtLeftTabArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonReserveAtLeftTabArea.UseVisualStyleBackColor = true;
@@ -286,7 +300,7 @@ namespace EvviZo
 			//
 			// btn_reception_lefttab
 			//
-			this.ButtonReceptionAtLeftButtonArea.Location = new System.Drawing.Point(686, 100);
+			this.ButtonReceptionAtLeftButtonArea.Location = new System.Drawing.Point(220, 8);
 			this.ButtonReceptionAtLeftButtonArea.Name = "btn_reception_lefttab";
 			this.ButtonReceptionAtLeftButtonArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonReceptionAtLeftButtonArea.UseVisualStyleBackColor = true;
@@ -294,7 +308,7 @@ namespace EvviZo
 			//
 			// btn_custinfo_lefttab
 			//
-			this.ButtonCustinfoAtLeftTabArea.Location = new System.Drawing.Point(792, 100);
+			this.ButtonCustinfoAtLeftTabArea.Location = new System.Drawing.Point(326, 8);
 			this.ButtonCustinfoAtLeftTabArea.Name = "btn_custinfo_lefttab";
 			this.ButtonCustinfoAtLeftTabArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonCustinfoAtLeftTabArea.UseVisualStyleBackColor = true;
@@ -302,7 +316,7 @@ namespace EvviZo
 			//
 			// btn_search_lefttab
 			//
-			this.ButtonSearchAtLeftTabArea.Location = new System.Drawing.Point(8, 146);
+			this.ButtonSearchAtLeftTabArea.Location = new System.Drawing.Point(432, 8);
 			this.ButtonSearchAtLeftTabArea.Name = "btn_search_lefttab";
 			this.ButtonSearchAtLeftTabArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchAtLeftTabArea.UseVisualStyleBackColor = true;
@@ -310,20 +324,20 @@ namespace EvviZo
 			//
 			// tbx_specified_word_1
 			//
-			this.TextBox9.Location = new System.Drawing.Point(114, 146);
+			this.TextBox9.Location = new System.Drawing.Point(8, 8);
 			this.TextBox9.Name = "tbx_specified_word_1";
 			this.TextBox9.Size = new System.Drawing.Size(150, 23);
 			//
 			// lbl_specified_cap_1
 			//
-			this.LabelSpecifiedCondition1.Location = new System.Drawing.Point(270, 146);
+			this.LabelSpecifiedCondition1.Location = new System.Drawing.Point(8, 8);
 			this.LabelSpecifiedCondition1.Name = "lbl_specified_cap_1";
 			this.LabelSpecifiedCondition1.Size = new System.Drawing.Size(120, 20);
 			this.LabelSpecifiedCondition1.Text = "Specified cap 1";
 			//
 			// btn_clear_specified
 			//
-			this.ButtonClearSpecified.Location = new System.Drawing.Point(396, 146);
+			this.ButtonClearSpecified.Location = new System.Drawing.Point(8, 8);
 			this.ButtonClearSpecified.Name = "btn_clear_specified";
 			this.ButtonClearSpecified.Size = new System.Drawing.Size(100, 30);
 			this.ButtonClearSpecified.UseVisualStyleBackColor = true;
@@ -331,7 +345,7 @@ namespace EvviZo
 			//
 			// btn_clear_sp
 			//
-			this.ButtonClearForTabPage3.Location = new System.Drawing.Point(502, 146);
+			this.ButtonClearForTabPage3.Location = new System.Drawing.Point(164, 8);
 			this.ButtonClearForTabPage3.Name = "btn_clear_sp";
 			this.ButtonClearForTabPage3.Size = new System.Drawing.Size(100, 30);
 			this.ButtonClearForTabPage3.UseVisualStyleBackColor = true;
@@ -339,7 +353,7 @@ namespace EvviZo
 			//
 			// btn_search_specified
 			//
-			this.ButtonSearchSpecified.Location = new System.Drawing.Point(608, 146);
+			this.ButtonSearchSpecified.Location = new System.Drawing.Point(114, 8);
 			this.ButtonSearchSpecified.Name = "btn_search_specified";
 			this.ButtonSearchSpecified.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchSpecified.UseVisualStyleBackColor = true;
@@ -347,7 +361,7 @@ namespace EvviZo
 			//
 			// btn_search_sp
 			//
-			this.ButtonSearchForTabPage3.Location = new System.Drawing.Point(714, 146);
+			this.ButtonSearchForTabPage3.Location = new System.Drawing.Point(270, 8);
 			this.ButtonSearchForTabPage3.Name = "btn_search_sp";
 			this.ButtonSearchForTabPage3.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchForTabPage3.UseVisualStyleBackColor = true;
@@ -355,27 +369,27 @@ namespace EvviZo
 			//
 			// lbl_info
 			//
-			this.LabelInfo.Location = new System.Drawing.Point(820, 146);
+			this.LabelInfo.Location = new System.Drawing.Point(220, 8);
 			this.LabelInfo.Name = "lbl_info";
 			this.LabelInfo.Size = new System.Drawing.Size(120, 20);
 			this.LabelInfo.Text = "Info";
 			//
 			// tbx_searchword_sp
 			//
-			this.TextBoxSearchWord_Specified.Location = new System.Drawing.Point(8, 182);
+			this.TextBoxSearchWord_Specified.Location = new System.Drawing.Point(134, 8);
 			this.TextBoxSearchWord_Specified.Name = "tbx_searchword_sp";
 			this.TextBoxSearchWord_Specified.Size = new System.Drawing.Size(150, 23);
 			//
 			// Label12
 			//
-			this.Label12.Location = new System.Drawing.Point(164, 182);
+			this.Label12.Location = new System.Drawing.Point(346, 8);
 			this.Label12.Name = "Label12";
 			this.Label12.Size = new System.Drawing.Size(120, 20);
 			this.Label12.Text = "";
 			//
 			// btn_search2
 			//
-			this.ButtonSearchTabPage2.Location = new System.Drawing.Point(290, 182);
+			this.ButtonSearchTabPage2.Location = new System.Drawing.Point(472, 8);
 			this.ButtonSearchTabPage2.Name = "btn_search2";
 			this.ButtonSearchTabPage2.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchTabPage2.UseVisualStyleBackColor = true;
@@ -383,98 +397,98 @@ namespace EvviZo
 			//
 			// Label13
 			//
-			this.Label13.Location = new System.Drawing.Point(396, 182);
+			this.Label13.Location = new System.Drawing.Point(376, 8);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(120, 20);
 			this.Label13.Text = "";
 			//
 			// tbx_user2date
 			//
-			this.TextBox3.Location = new System.Drawing.Point(522, 182);
+			this.TextBox3.Location = new System.Drawing.Point(502, 8);
 			this.TextBox3.Name = "tbx_user2date";
 			this.TextBox3.Size = new System.Drawing.Size(150, 23);
 			//
 			// tbx_user2
 			//
-			this.TextBox4.Location = new System.Drawing.Point(678, 182);
+			this.TextBox4.Location = new System.Drawing.Point(658, 8);
 			this.TextBox4.Name = "tbx_user2";
 			this.TextBox4.Size = new System.Drawing.Size(150, 23);
 			//
 			// tbx_user1date
 			//
-			this.TextBox1.Location = new System.Drawing.Point(8, 218);
+			this.TextBox1.Location = new System.Drawing.Point(8, 44);
 			this.TextBox1.Name = "tbx_user1date";
 			this.TextBox1.Size = new System.Drawing.Size(150, 23);
 			//
 			// tbx_user1
 			//
-			this.TextBox2.Location = new System.Drawing.Point(164, 218);
+			this.TextBox2.Location = new System.Drawing.Point(164, 44);
 			this.TextBox2.Name = "tbx_user1";
 			this.TextBox2.Size = new System.Drawing.Size(150, 23);
 			//
 			// tbx_cust_lastvisit
 			//
-			this.TextBoxCustLastVisit.Location = new System.Drawing.Point(320, 218);
+			this.TextBoxCustLastVisit.Location = new System.Drawing.Point(320, 44);
 			this.TextBoxCustLastVisit.Name = "tbx_cust_lastvisit";
 			this.TextBoxCustLastVisit.Size = new System.Drawing.Size(150, 23);
 			//
 			// tbx_pet_firstvisit
 			//
-			this.TextBoxPetFirstVisit.Location = new System.Drawing.Point(476, 218);
+			this.TextBoxPetFirstVisit.Location = new System.Drawing.Point(476, 44);
 			this.TextBoxPetFirstVisit.Name = "tbx_pet_firstvisit";
 			this.TextBoxPetFirstVisit.Size = new System.Drawing.Size(150, 23);
 			//
 			// tbx_custtype
 			//
-			this.TextBoxCustType.Location = new System.Drawing.Point(632, 218);
+			this.TextBoxCustType.Location = new System.Drawing.Point(632, 44);
 			this.TextBoxCustType.Name = "tbx_custtype";
 			this.TextBoxCustType.Size = new System.Drawing.Size(150, 23);
 			//
 			// lbl_user2date
 			//
-			this.Label9.Location = new System.Drawing.Point(788, 218);
+			this.Label9.Location = new System.Drawing.Point(788, 44);
 			this.Label9.Name = "lbl_user2date";
 			this.Label9.Size = new System.Drawing.Size(120, 20);
 			this.Label9.Text = "User2date";
 			//
 			// lbl_user2
 			//
-			this.Label8.Location = new System.Drawing.Point(8, 247);
+			this.Label8.Location = new System.Drawing.Point(8, 73);
 			this.Label8.Name = "lbl_user2";
 			this.Label8.Size = new System.Drawing.Size(120, 20);
 			this.Label8.Text = "User2";
 			//
 			// lbl_user1date
 			//
-			this.Label11.Location = new System.Drawing.Point(134, 247);
+			this.Label11.Location = new System.Drawing.Point(134, 73);
 			this.Label11.Name = "lbl_user1date";
 			this.Label11.Size = new System.Drawing.Size(120, 20);
 			this.Label11.Text = "User1date";
 			//
 			// lbl_user1
 			//
-			this.Label10.Location = new System.Drawing.Point(260, 247);
+			this.Label10.Location = new System.Drawing.Point(260, 73);
 			this.Label10.Name = "lbl_user1";
 			this.Label10.Size = new System.Drawing.Size(120, 20);
 			this.Label10.Text = "User1";
 			//
 			// Label15
 			//
-			this.Label15.Location = new System.Drawing.Point(386, 247);
+			this.Label15.Location = new System.Drawing.Point(386, 73);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(120, 20);
 			this.Label15.Text = "";
 			//
 			// Label16
 			//
-			this.Label16.Location = new System.Drawing.Point(512, 247);
+			this.Label16.Location = new System.Drawing.Point(512, 73);
 			this.Label16.Name = "Label16";
 			this.Label16.Size = new System.Drawing.Size(120, 20);
 			this.Label16.Text = "";
 			//
 			// Label14
 			//
-			this.Label14.Location = new System.Drawing.Point(638, 247);
+			this.Label14.Location = new System.Drawing.Point(638, 73);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(120, 20);
 			this.Label14.Text = "";
@@ -484,29 +498,64 @@ namespace EvviZo
 			this.Tab.Controls.Add(this.Tabpage1);
 			this.Tab.Controls.Add(this.Tabpage2);
 			this.Tab.Controls.Add(this.Tabpage3);
-			this.Tab.Location = new System.Drawing.Point(8, 273);
+			this.Tab.Location = new System.Drawing.Point(8, 44);
 			this.Tab.Name = "C1DockingTab1";
-			this.Tab.Size = new System.Drawing.Size(944, 68);
+			this.Tab.Size = new System.Drawing.Size(944, 350);
 			//
 			// C1DockingTabPage1
 			//
+			this.Tabpage1.Controls.Add(this.ButtonSearch_Simple);
+			this.Tabpage1.Controls.Add(this.TextBoxSearchWord_Simple);
+			this.Tabpage1.Controls.Add(this.LabelSearchWord);
+			this.Tabpage1.Controls.Add(this.LabelCaptionCheckboxenOnOff);
+			this.Tabpage1.Controls.Add(this.ButtonEnablecheckboxes);
+			this.Tabpage1.Controls.Add(this.PanelCheckboxes);
+			this.Tabpage1.Controls.Add(this.GetWithoutHyphonTels);
+			this.Tabpage1.Controls.Add(this.LabelTel2NoHyphonCapshion);
 			this.Tabpage1.Location = new System.Drawing.Point(1, 24);
 			this.Tabpage1.Name = "C1DockingTabPage1";
-			this.Tabpage1.Size = new System.Drawing.Size(942, 40);
+			this.Tabpage1.Size = new System.Drawing.Size(942, 322);
 			this.Tabpage1.Text = "";
 			//
 			// C1DockingTabPage2
 			//
+			this.Tabpage2.Controls.Add(this.ButtonClearSpecified);
+			this.Tabpage2.Controls.Add(this.ButtonSearchSpecified);
+			this.Tabpage2.Controls.Add(this.LabelInfo);
+			this.Tabpage2.Controls.Add(this.Label12);
+			this.Tabpage2.Controls.Add(this.ButtonSearchTabPage2);
+			this.Tabpage2.Controls.Add(this.PanelCondition);
+			this.Tabpage2.Controls.Add(this.PanelSpecifiedAdder);
+			this.Tabpage2.Controls.Add(this.ButtonRegisterCondition);
+			this.Tabpage2.Controls.Add(this.LabelMsgCondChange);
 			this.Tabpage2.Location = new System.Drawing.Point(1, 24);
 			this.Tabpage2.Name = "C1DockingTabPage2";
-			this.Tabpage2.Size = new System.Drawing.Size(942, 40);
+			this.Tabpage2.Size = new System.Drawing.Size(942, 322);
 			this.Tabpage2.Text = "";
 			//
 			// C1DockingTabPage3
 			//
+			this.Tabpage3.Controls.Add(this.TextBox9);
+			this.Tabpage3.Controls.Add(this.ButtonClearForTabPage3);
+			this.Tabpage3.Controls.Add(this.ButtonSearchForTabPage3);
+			this.Tabpage3.Controls.Add(this.Label13);
+			this.Tabpage3.Controls.Add(this.TextBox3);
+			this.Tabpage3.Controls.Add(this.TextBox4);
+			this.Tabpage3.Controls.Add(this.TextBox1);
+			this.Tabpage3.Controls.Add(this.TextBox2);
+			this.Tabpage3.Controls.Add(this.TextBoxCustLastVisit);
+			this.Tabpage3.Controls.Add(this.TextBoxPetFirstVisit);
+			this.Tabpage3.Controls.Add(this.TextBoxCustType);
+			this.Tabpage3.Controls.Add(this.Label9);
+			this.Tabpage3.Controls.Add(this.Label8);
+			this.Tabpage3.Controls.Add(this.Label11);
+			this.Tabpage3.Controls.Add(this.Label10);
+			this.Tabpage3.Controls.Add(this.Label15);
+			this.Tabpage3.Controls.Add(this.Label16);
+			this.Tabpage3.Controls.Add(this.Label14);
 			this.Tabpage3.Location = new System.Drawing.Point(1, 24);
 			this.Tabpage3.Name = "C1DockingTabPage3";
-			this.Tabpage3.Size = new System.Drawing.Size(942, 40);
+			this.Tabpage3.Size = new System.Drawing.Size(942, 322);
 			this.Tabpage3.Text = "";
 			//
 			// C1SuperTooltip1
@@ -514,14 +563,15 @@ namespace EvviZo
 			//
 			// gbx_db_regist
 			//
-			this.GroupDbRegist.Location = new System.Drawing.Point(8, 347);
+			this.GroupDbRegist.Controls.Add(this.ButtonDbRegist);
+			this.GroupDbRegist.Location = new System.Drawing.Point(8, 400);
 			this.GroupDbRegist.Name = "gbx_db_regist";
-			this.GroupDbRegist.Size = new System.Drawing.Size(460, 40);
+			this.GroupDbRegist.Size = new System.Drawing.Size(460, 58);
 			this.GroupDbRegist.Text = "Db regist";
 			//
 			// btn_db_regist
 			//
-			this.ButtonDbRegist.Location = new System.Drawing.Point(474, 347);
+			this.ButtonDbRegist.Location = new System.Drawing.Point(8, 20);
 			this.ButtonDbRegist.Name = "btn_db_regist";
 			this.ButtonDbRegist.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDbRegist.UseVisualStyleBackColor = true;
@@ -529,21 +579,25 @@ namespace EvviZo
 			//
 			// gbx_fileoutput
 			//
-			this.GroupFileoutput.Location = new System.Drawing.Point(8, 393);
+			this.GroupFileoutput.Controls.Add(this.RadiobuttonCsv);
+			this.GroupFileoutput.Controls.Add(this.ButtonFileoutput);
+			this.GroupFileoutput.Controls.Add(this.rbtn_fileoutput_xls);
+			this.GroupFileoutput.Controls.Add(this.Panel1);
+			this.GroupFileoutput.Location = new System.Drawing.Point(474, 400);
 			this.GroupFileoutput.Name = "gbx_fileoutput";
-			this.GroupFileoutput.Size = new System.Drawing.Size(460, 40);
+			this.GroupFileoutput.Size = new System.Drawing.Size(460, 104);
 			this.GroupFileoutput.Text = "Fileoutput";
 			//
 			// rbtn_fileoutput_csv
 			//
-			this.RadiobuttonCsv.Location = new System.Drawing.Point(474, 393);
+			this.RadiobuttonCsv.Location = new System.Drawing.Point(8, 20);
 			this.RadiobuttonCsv.Name = "rbtn_fileoutput_csv";
 			this.RadiobuttonCsv.Size = new System.Drawing.Size(140, 22);
 			this.RadiobuttonCsv.Text = "Fileoutput csv";
 			//
 			// btn_fileoutput
 			//
-			this.ButtonFileoutput.Location = new System.Drawing.Point(620, 393);
+			this.ButtonFileoutput.Location = new System.Drawing.Point(154, 20);
 			this.ButtonFileoutput.Name = "btn_fileoutput";
 			this.ButtonFileoutput.Size = new System.Drawing.Size(100, 30);
 			this.ButtonFileoutput.UseVisualStyleBackColor = true;
@@ -551,34 +605,36 @@ namespace EvviZo
 			//
 			// rbtn_fileoutput_xls
 			//
-			this.rbtn_fileoutput_xls.Location = new System.Drawing.Point(726, 393);
+			this.rbtn_fileoutput_xls.Location = new System.Drawing.Point(260, 20);
 			this.rbtn_fileoutput_xls.Name = "rbtn_fileoutput_xls";
 			this.rbtn_fileoutput_xls.Size = new System.Drawing.Size(140, 22);
 			this.rbtn_fileoutput_xls.Text = "Fileoutput xls";
 			//
 			// lbl_printsetting_warn
 			//
-			this.LabelXlsWarning.Location = new System.Drawing.Point(8, 439);
+			this.LabelXlsWarning.Location = new System.Drawing.Point(8, 8);
 			this.LabelXlsWarning.Name = "lbl_printsetting_warn";
 			this.LabelXlsWarning.Size = new System.Drawing.Size(120, 20);
 			this.LabelXlsWarning.Text = "Printsetting warn";
 			//
 			// Panel1
 			//
-			this.Panel1.Location = new System.Drawing.Point(134, 439);
+			this.Panel1.Controls.Add(this.LabelXlsWarning);
+			this.Panel1.Controls.Add(this.LabelXlsWarnToolTip);
+			this.Panel1.Location = new System.Drawing.Point(8, 56);
 			this.Panel1.Name = "Panel1";
-			this.Panel1.Size = new System.Drawing.Size(460, 40);
+			this.Panel1.Size = new System.Drawing.Size(444, 40);
 			//
 			// lbl_fileoutput_xls_warning
 			//
-			this.LabelXlsWarnToolTip.Location = new System.Drawing.Point(600, 439);
+			this.LabelXlsWarnToolTip.Location = new System.Drawing.Point(134, 8);
 			this.LabelXlsWarnToolTip.Name = "lbl_fileoutput_xls_warning";
 			this.LabelXlsWarnToolTip.Size = new System.Drawing.Size(120, 20);
 			this.LabelXlsWarnToolTip.Text = "Fileoutput xls warning";
 			//
 			// btn_back
 			//
-			this.ButtonBackFromSearchForm.Location = new System.Drawing.Point(726, 439);
+			this.ButtonBackFromSearchForm.Location = new System.Drawing.Point(8, 510);
 			this.ButtonBackFromSearchForm.Name = "btn_back";
 			this.ButtonBackFromSearchForm.Size = new System.Drawing.Size(100, 30);
 			this.ButtonBackFromSearchForm.UseVisualStyleBackColor = true;
@@ -586,45 +642,52 @@ namespace EvviZo
 			//
 			// lbl_title
 			//
-			this.Label7.Location = new System.Drawing.Point(832, 439);
+			this.Label7.Location = new System.Drawing.Point(8, 8);
 			this.Label7.Name = "lbl_title";
 			this.Label7.Size = new System.Drawing.Size(120, 20);
 			this.Label7.Text = "Title";
 			//
 			// Panel2
 			//
-			this.PanelResult.Location = new System.Drawing.Point(8, 485);
+			this.PanelResult.Controls.Add(this.Label7);
+			this.PanelResult.Controls.Add(this.C1FlexGrid2);
+			this.PanelResult.Controls.Add(this.LabelSearchCount);
+			this.PanelResult.Location = new System.Drawing.Point(114, 510);
 			this.PanelResult.Name = "Panel2";
-			this.PanelResult.Size = new System.Drawing.Size(460, 40);
+			this.PanelResult.Size = new System.Drawing.Size(460, 268);
 			//
 			// c1fg_result
 			//
-			this.C1FlexGrid2.Location = new System.Drawing.Point(474, 485);
+			this.C1FlexGrid2.Location = new System.Drawing.Point(8, 34);
 			this.C1FlexGrid2.Name = "c1fg_result";
 			this.C1FlexGrid2.Size = new System.Drawing.Size(460, 200);
 			//
 			// lbl_searchcount
 			//
-			this.LabelSearchCount.Location = new System.Drawing.Point(8, 691);
+			this.LabelSearchCount.Location = new System.Drawing.Point(8, 240);
 			this.LabelSearchCount.Name = "lbl_searchcount";
 			this.LabelSearchCount.Size = new System.Drawing.Size(120, 20);
 			this.LabelSearchCount.Text = "Searchcount";
 			//
 			// Panel3
 			//
-			this.PanelCondition.Location = new System.Drawing.Point(134, 691);
+			this.PanelCondition.Controls.Add(this.FlowLayoutPanel1);
+			this.PanelCondition.Location = new System.Drawing.Point(8, 44);
 			this.PanelCondition.Name = "Panel3";
-			this.PanelCondition.Size = new System.Drawing.Size(460, 40);
+			this.PanelCondition.Size = new System.Drawing.Size(460, 234);
 			//
 			// pnl_specified_1
 			//
-			this.Panelspecified_1.Location = new System.Drawing.Point(8, 737);
+			this.Panelspecified_1.Controls.Add(this.LabelSpecifiedCondition1);
+			this.Panelspecified_1.Controls.Add(this.TextBoxSearchWord_Specified);
+			this.Panelspecified_1.Controls.Add(this.ButtonDelCond1);
+			this.Panelspecified_1.Location = new System.Drawing.Point(8, 8);
 			this.Panelspecified_1.Name = "pnl_specified_1";
-			this.Panelspecified_1.Size = new System.Drawing.Size(460, 40);
+			this.Panelspecified_1.Size = new System.Drawing.Size(428, 46);
 			//
 			// btn_specified_del_1
 			//
-			this.ButtonDelCond1.Location = new System.Drawing.Point(474, 737);
+			this.ButtonDelCond1.Location = new System.Drawing.Point(290, 8);
 			this.ButtonDelCond1.Name = "btn_specified_del_1";
 			this.ButtonDelCond1.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDelCond1.UseVisualStyleBackColor = true;
@@ -632,27 +695,31 @@ namespace EvviZo
 			//
 			// pnl_specified_add
 			//
-			this.PanelSpecifiedAdder.Location = new System.Drawing.Point(8, 783);
+			this.PanelSpecifiedAdder.Controls.Add(this.LabelSpecifiedOpen);
+			this.PanelSpecifiedAdder.Controls.Add(this.Label18);
+			this.PanelSpecifiedAdder.Controls.Add(this.ButtonSpecifiedFrequence2);
+			this.PanelSpecifiedAdder.Controls.Add(this.ButtonSpecifiedFrequence1);
+			this.PanelSpecifiedAdder.Location = new System.Drawing.Point(474, 44);
 			this.PanelSpecifiedAdder.Name = "pnl_specified_add";
-			this.PanelSpecifiedAdder.Size = new System.Drawing.Size(460, 40);
+			this.PanelSpecifiedAdder.Size = new System.Drawing.Size(460, 82);
 			//
 			// lbl_specified_open
 			//
-			this.LabelSpecifiedOpen.Location = new System.Drawing.Point(474, 783);
+			this.LabelSpecifiedOpen.Location = new System.Drawing.Point(8, 8);
 			this.LabelSpecifiedOpen.Name = "lbl_specified_open";
 			this.LabelSpecifiedOpen.Size = new System.Drawing.Size(120, 20);
 			this.LabelSpecifiedOpen.Text = "Specified open";
 			//
 			// lbl_specified_open_cap
 			//
-			this.Label18.Location = new System.Drawing.Point(600, 783);
+			this.Label18.Location = new System.Drawing.Point(134, 8);
 			this.Label18.Name = "lbl_specified_open_cap";
 			this.Label18.Size = new System.Drawing.Size(120, 20);
 			this.Label18.Text = "Specified open cap";
 			//
 			// btn_specified_freq2
 			//
-			this.ButtonSpecifiedFrequence2.Location = new System.Drawing.Point(726, 783);
+			this.ButtonSpecifiedFrequence2.Location = new System.Drawing.Point(260, 8);
 			this.ButtonSpecifiedFrequence2.Name = "btn_specified_freq2";
 			this.ButtonSpecifiedFrequence2.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSpecifiedFrequence2.UseVisualStyleBackColor = true;
@@ -660,7 +727,7 @@ namespace EvviZo
 			//
 			// btn_specified_freq1
 			//
-			this.ButtonSpecifiedFrequence1.Location = new System.Drawing.Point(832, 783);
+			this.ButtonSpecifiedFrequence1.Location = new System.Drawing.Point(8, 44);
 			this.ButtonSpecifiedFrequence1.Name = "btn_specified_freq1";
 			this.ButtonSpecifiedFrequence1.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSpecifiedFrequence1.UseVisualStyleBackColor = true;
@@ -668,19 +735,26 @@ namespace EvviZo
 			//
 			// FlowLayoutPanel1
 			//
-			this.FlowLayoutPanel1.Location = new System.Drawing.Point(8, 829);
+			this.FlowLayoutPanel1.Controls.Add(this.Panelspecified_1);
+			this.FlowLayoutPanel1.Controls.Add(this.Panelspecified_2);
+			this.FlowLayoutPanel1.Controls.Add(this.Panelspecified_3);
+			this.FlowLayoutPanel1.Controls.Add(this.Panelspecified_4);
+			this.FlowLayoutPanel1.Location = new System.Drawing.Point(8, 8);
 			this.FlowLayoutPanel1.Name = "FlowLayoutPanel1";
-			this.FlowLayoutPanel1.Size = new System.Drawing.Size(460, 40);
+			this.FlowLayoutPanel1.Size = new System.Drawing.Size(444, 218);
 			//
 			// pnl_specified_2
 			//
-			this.Panelspecified_2.Location = new System.Drawing.Point(474, 829);
+			this.Panelspecified_2.Controls.Add(this.Button9);
+			this.Panelspecified_2.Controls.Add(this.TextBox8);
+			this.Panelspecified_2.Controls.Add(this.LabelSpecifiedCondition2);
+			this.Panelspecified_2.Location = new System.Drawing.Point(8, 60);
 			this.Panelspecified_2.Name = "pnl_specified_2";
-			this.Panelspecified_2.Size = new System.Drawing.Size(460, 40);
+			this.Panelspecified_2.Size = new System.Drawing.Size(428, 46);
 			//
 			// btn_specified_del_2
 			//
-			this.Button9.Location = new System.Drawing.Point(8, 875);
+			this.Button9.Location = new System.Drawing.Point(8, 8);
 			this.Button9.Name = "btn_specified_del_2";
 			this.Button9.Size = new System.Drawing.Size(100, 30);
 			this.Button9.UseVisualStyleBackColor = true;
@@ -688,26 +762,29 @@ namespace EvviZo
 			//
 			// tbx_specified_word_2
 			//
-			this.TextBox8.Location = new System.Drawing.Point(114, 875);
+			this.TextBox8.Location = new System.Drawing.Point(114, 8);
 			this.TextBox8.Name = "tbx_specified_word_2";
 			this.TextBox8.Size = new System.Drawing.Size(150, 23);
 			//
 			// lbl_specified_cap_2
 			//
-			this.LabelSpecifiedCondition2.Location = new System.Drawing.Point(270, 875);
+			this.LabelSpecifiedCondition2.Location = new System.Drawing.Point(270, 8);
 			this.LabelSpecifiedCondition2.Name = "lbl_specified_cap_2";
 			this.LabelSpecifiedCondition2.Size = new System.Drawing.Size(120, 20);
 			this.LabelSpecifiedCondition2.Text = "Specified cap 2";
 			//
 			// pnl_specified_3
 			//
-			this.Panelspecified_3.Location = new System.Drawing.Point(396, 875);
+			this.Panelspecified_3.Controls.Add(this.ButtonDelCond3);
+			this.Panelspecified_3.Controls.Add(this.TextBox11);
+			this.Panelspecified_3.Controls.Add(this.LabelSpecifiedCondition3);
+			this.Panelspecified_3.Location = new System.Drawing.Point(8, 112);
 			this.Panelspecified_3.Name = "pnl_specified_3";
-			this.Panelspecified_3.Size = new System.Drawing.Size(460, 40);
+			this.Panelspecified_3.Size = new System.Drawing.Size(428, 46);
 			//
 			// btn_specified_del_3
 			//
-			this.ButtonDelCond3.Location = new System.Drawing.Point(8, 921);
+			this.ButtonDelCond3.Location = new System.Drawing.Point(8, 8);
 			this.ButtonDelCond3.Name = "btn_specified_del_3";
 			this.ButtonDelCond3.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDelCond3.UseVisualStyleBackColor = true;
@@ -715,26 +792,29 @@ namespace EvviZo
 			//
 			// tbx_specified_word_3
 			//
-			this.TextBox11.Location = new System.Drawing.Point(114, 921);
+			this.TextBox11.Location = new System.Drawing.Point(114, 8);
 			this.TextBox11.Name = "tbx_specified_word_3";
 			this.TextBox11.Size = new System.Drawing.Size(150, 23);
 			//
 			// lbl_specified_cap_3
 			//
-			this.LabelSpecifiedCondition3.Location = new System.Drawing.Point(270, 921);
+			this.LabelSpecifiedCondition3.Location = new System.Drawing.Point(270, 8);
 			this.LabelSpecifiedCondition3.Name = "lbl_specified_cap_3";
 			this.LabelSpecifiedCondition3.Size = new System.Drawing.Size(120, 20);
 			this.LabelSpecifiedCondition3.Text = "Specified cap 3";
 			//
 			// pnl_specified_4
 			//
-			this.Panelspecified_4.Location = new System.Drawing.Point(396, 921);
+			this.Panelspecified_4.Controls.Add(this.ButtonDelCond4);
+			this.Panelspecified_4.Controls.Add(this.TextBox13);
+			this.Panelspecified_4.Controls.Add(this.LabelSpecifiedCondition4);
+			this.Panelspecified_4.Location = new System.Drawing.Point(8, 164);
 			this.Panelspecified_4.Name = "pnl_specified_4";
-			this.Panelspecified_4.Size = new System.Drawing.Size(460, 40);
+			this.Panelspecified_4.Size = new System.Drawing.Size(428, 46);
 			//
 			// btn_specified_del_4
 			//
-			this.ButtonDelCond4.Location = new System.Drawing.Point(8, 967);
+			this.ButtonDelCond4.Location = new System.Drawing.Point(8, 8);
 			this.ButtonDelCond4.Name = "btn_specified_del_4";
 			this.ButtonDelCond4.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDelCond4.UseVisualStyleBackColor = true;
@@ -742,20 +822,20 @@ namespace EvviZo
 			//
 			// tbx_specified_word_4
 			//
-			this.TextBox13.Location = new System.Drawing.Point(114, 967);
+			this.TextBox13.Location = new System.Drawing.Point(114, 8);
 			this.TextBox13.Name = "tbx_specified_word_4";
 			this.TextBox13.Size = new System.Drawing.Size(150, 23);
 			//
 			// lbl_specified_cap_4
 			//
-			this.LabelSpecifiedCondition4.Location = new System.Drawing.Point(270, 967);
+			this.LabelSpecifiedCondition4.Location = new System.Drawing.Point(270, 8);
 			this.LabelSpecifiedCondition4.Name = "lbl_specified_cap_4";
 			this.LabelSpecifiedCondition4.Size = new System.Drawing.Size(120, 20);
 			this.LabelSpecifiedCondition4.Text = "Specified cap 4";
 			//
 			// btn_specified_regist_cond
 			//
-			this.ButtonRegisterCondition.Location = new System.Drawing.Point(396, 967);
+			this.ButtonRegisterCondition.Location = new System.Drawing.Point(8, 284);
 			this.ButtonRegisterCondition.Name = "btn_specified_regist_cond";
 			this.ButtonRegisterCondition.Size = new System.Drawing.Size(100, 30);
 			this.ButtonRegisterCondition.UseVisualStyleBackColor = true;
@@ -763,21 +843,21 @@ namespace EvviZo
 			//
 			// lbl_msg_cond_change
 			//
-			this.LabelMsgCondChange.Location = new System.Drawing.Point(502, 967);
+			this.LabelMsgCondChange.Location = new System.Drawing.Point(114, 284);
 			this.LabelMsgCondChange.Name = "lbl_msg_cond_change";
 			this.LabelMsgCondChange.Size = new System.Drawing.Size(120, 20);
 			this.LabelMsgCondChange.Text = "Msg cond change";
 			//
 			// GroupBox1
 			//
-			this.GroupBox1.Location = new System.Drawing.Point(8, 1003);
+			this.GroupBox1.Location = new System.Drawing.Point(8, 784);
 			this.GroupBox1.Name = "GroupBox1";
 			this.GroupBox1.Size = new System.Drawing.Size(460, 40);
 			this.GroupBox1.Text = "";
 			//
 			// btn_dummy
 			//
-			this.ButtonDummy.Location = new System.Drawing.Point(474, 1003);
+			this.ButtonDummy.Location = new System.Drawing.Point(474, 784);
 			this.ButtonDummy.Name = "btn_dummy";
 			this.ButtonDummy.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDummy.UseVisualStyleBackColor = true;
@@ -785,28 +865,28 @@ namespace EvviZo
 			//
 			// cbx_tel_ignore_hyphon
 			//
-			this.GetWithoutHyphonTels.Location = new System.Drawing.Point(580, 1003);
+			this.GetWithoutHyphonTels.Location = new System.Drawing.Point(474, 44);
 			this.GetWithoutHyphonTels.Name = "cbx_tel_ignore_hyphon";
 			this.GetWithoutHyphonTels.Size = new System.Drawing.Size(140, 22);
 			this.GetWithoutHyphonTels.Text = "Tel ignore hyphon";
 			//
 			// lbl_tel_ignore_hyphon
 			//
-			this.LabelTel2NoHyphonCapshion.Location = new System.Drawing.Point(726, 1003);
+			this.LabelTel2NoHyphonCapshion.Location = new System.Drawing.Point(620, 44);
 			this.LabelTel2NoHyphonCapshion.Name = "lbl_tel_ignore_hyphon";
 			this.LabelTel2NoHyphonCapshion.Size = new System.Drawing.Size(120, 20);
 			this.LabelTel2NoHyphonCapshion.Text = "Tel ignore hyphon";
 			//
 			// Label4
 			//
-			this.Label4.Location = new System.Drawing.Point(8, 1049);
+			this.Label4.Location = new System.Drawing.Point(580, 784);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(120, 20);
 			this.Label4.Text = "";
 			//
 			// Label3
 			//
-			this.Label3.Location = new System.Drawing.Point(134, 1049);
+			this.Label3.Location = new System.Drawing.Point(706, 784);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(120, 20);
 			this.Label3.Text = "";
@@ -817,99 +897,19 @@ namespace EvviZo
 			//
 			// FormSearch
 			//
-			this.ClientSize = new System.Drawing.Size(960, 1077);
+			this.ClientSize = new System.Drawing.Size(960, 832);
 			this.Controls.Add(this.ButtonReturn_Left);
-			this.Controls.Add(this.ButtonSearch_Simple);
-			this.Controls.Add(this.TextBoxSearchWord_Simple);
-			this.Controls.Add(this.LabelSearchWord);
-			this.Controls.Add(this.CheckboxSex);
-			this.Controls.Add(this.CheckboxHedgeNo);
-			this.Controls.Add(this.CheckBox1);
-			this.Controls.Add(this.CheckboxPetmemo);
-			this.Controls.Add(this.CheckboxBreed);
-			this.Controls.Add(this.CheckboxTel);
-			this.Controls.Add(this.CheckboxMicroChipId);
-			this.Controls.Add(this.CheckboxKind);
-			this.Controls.Add(this.CheckboxAddress);
-			this.Controls.Add(this.CheckBox13);
-			this.Controls.Add(this.CheckboxPetname);
-			this.Controls.Add(this.CheckboxCustname);
-			this.Controls.Add(this.CheckboxKarteno);
-			this.Controls.Add(this.CheckBoxCustomerNo);
-			this.Controls.Add(this.LabelCaptionCheckboxenOnOff);
-			this.Controls.Add(this.ButtonEnablecheckboxes);
-			this.Controls.Add(this.PanelCheckboxes);
 			this.Controls.Add(this.ButtonReserveAtLeftTabArea);
 			this.Controls.Add(this.ButtonReceptionAtLeftButtonArea);
 			this.Controls.Add(this.ButtonCustinfoAtLeftTabArea);
 			this.Controls.Add(this.ButtonSearchAtLeftTabArea);
-			this.Controls.Add(this.TextBox9);
-			this.Controls.Add(this.LabelSpecifiedCondition1);
-			this.Controls.Add(this.ButtonClearSpecified);
-			this.Controls.Add(this.ButtonClearForTabPage3);
-			this.Controls.Add(this.ButtonSearchSpecified);
-			this.Controls.Add(this.ButtonSearchForTabPage3);
-			this.Controls.Add(this.LabelInfo);
-			this.Controls.Add(this.TextBoxSearchWord_Specified);
-			this.Controls.Add(this.Label12);
-			this.Controls.Add(this.ButtonSearchTabPage2);
-			this.Controls.Add(this.Label13);
-			this.Controls.Add(this.TextBox3);
-			this.Controls.Add(this.TextBox4);
-			this.Controls.Add(this.TextBox1);
-			this.Controls.Add(this.TextBox2);
-			this.Controls.Add(this.TextBoxCustLastVisit);
-			this.Controls.Add(this.TextBoxPetFirstVisit);
-			this.Controls.Add(this.TextBoxCustType);
-			this.Controls.Add(this.Label9);
-			this.Controls.Add(this.Label8);
-			this.Controls.Add(this.Label11);
-			this.Controls.Add(this.Label10);
-			this.Controls.Add(this.Label15);
-			this.Controls.Add(this.Label16);
-			this.Controls.Add(this.Label14);
 			this.Controls.Add(this.Tab);
 			this.Controls.Add(this.GroupDbRegist);
-			this.Controls.Add(this.ButtonDbRegist);
 			this.Controls.Add(this.GroupFileoutput);
-			this.Controls.Add(this.RadiobuttonCsv);
-			this.Controls.Add(this.ButtonFileoutput);
-			this.Controls.Add(this.rbtn_fileoutput_xls);
-			this.Controls.Add(this.LabelXlsWarning);
-			this.Controls.Add(this.Panel1);
-			this.Controls.Add(this.LabelXlsWarnToolTip);
 			this.Controls.Add(this.ButtonBackFromSearchForm);
-			this.Controls.Add(this.Label7);
 			this.Controls.Add(this.PanelResult);
-			this.Controls.Add(this.C1FlexGrid2);
-			this.Controls.Add(this.LabelSearchCount);
-			this.Controls.Add(this.PanelCondition);
-			this.Controls.Add(this.Panelspecified_1);
-			this.Controls.Add(this.ButtonDelCond1);
-			this.Controls.Add(this.PanelSpecifiedAdder);
-			this.Controls.Add(this.LabelSpecifiedOpen);
-			this.Controls.Add(this.Label18);
-			this.Controls.Add(this.ButtonSpecifiedFrequence2);
-			this.Controls.Add(this.ButtonSpecifiedFrequence1);
-			this.Controls.Add(this.FlowLayoutPanel1);
-			this.Controls.Add(this.Panelspecified_2);
-			this.Controls.Add(this.Button9);
-			this.Controls.Add(this.TextBox8);
-			this.Controls.Add(this.LabelSpecifiedCondition2);
-			this.Controls.Add(this.Panelspecified_3);
-			this.Controls.Add(this.ButtonDelCond3);
-			this.Controls.Add(this.TextBox11);
-			this.Controls.Add(this.LabelSpecifiedCondition3);
-			this.Controls.Add(this.Panelspecified_4);
-			this.Controls.Add(this.ButtonDelCond4);
-			this.Controls.Add(this.TextBox13);
-			this.Controls.Add(this.LabelSpecifiedCondition4);
-			this.Controls.Add(this.ButtonRegisterCondition);
-			this.Controls.Add(this.LabelMsgCondChange);
 			this.Controls.Add(this.GroupBox1);
 			this.Controls.Add(this.ButtonDummy);
-			this.Controls.Add(this.GetWithoutHyphonTels);
-			this.Controls.Add(this.LabelTel2NoHyphonCapshion);
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.Label3);
 			this.Name = "FormSearch";

@@ -72,18 +72,30 @@ namespace EvviZo
 
 		private void pkscal_DateDoubleClick(object sender, EventArgs e)
 		{
+			btn_ok_Click(sender, e);
 		}
 
 		private void pkscal_DateChanged(object sender, EventArgs e)
 		{
+			if (Information.IsDate(pkscal.SelectedDay))
+			{
+				selected_day = Conversions.ToDate(pkscal.SelectedDay).ToString(PubFunctions.g_DatetimeFormatShort_strcYMD());
+			}
 		}
 
 		private void FormSelectConsultDay_Load(object sender, EventArgs e)
 		{
+			if (scheduledday != null)
+			{
+				pkscal.ScheduledDay = scheduledday;
+			}
+			pkscal.SelectedDay = selected_day;
 		}
 
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			is_ok = true;
+			Close();
 		}
 	}
 }

@@ -281,10 +281,118 @@ namespace EvviZo
 				}
 				child = childFormHome;
 			}
-			// Other modes are added here with their screens (issues 7-12):
-			// MODE_CUSTINFO, MODE_SEARCH, MODE_RECEPTION, MODE_CONSULTHISTORY, MODE_RESERVE,
-			// MODE_ACCOUNT, MODE_SALES, MODE_SPREADSHEET, MODE_INSREZEPT, MODE_DM, MODE_SPECLIST,
-			// MODE_BIZ_VISIT_COUNT, MODE_BIZ_SALES_CUSTPETLIST, MODE_BIZ_SALES_BY_ITEM_BY_MONTH.
+			else if (mode == MODE_CUSTINFO)
+			{
+				if (childFormCustInfo == null || childFormCustInfo.IsDisposed)
+				{
+					FormHelpers.SetCustInfo(this, new FormCustInfo());
+				}
+				child = childFormCustInfo;
+			}
+			else if (mode == MODE_SEARCH)
+			{
+				if (childFormSearch == null || childFormSearch.IsDisposed)
+				{
+					FormHelpers.SetSearch(this, new FormSearch());
+				}
+				child = childFormSearch;
+			}
+			else if (mode == MODE_RECEPTION)
+			{
+				if (childFormReceptionEpark == null || childFormReceptionEpark.IsDisposed)
+				{
+					childFormReceptionEpark = new FormReceptionEpark();
+				}
+				child = childFormReceptionEpark;
+			}
+			else if (mode == MODE_CONSULTHISTORY)
+			{
+				if (childFormConsultHistory == null || childFormConsultHistory.IsDisposed)
+				{
+					FormHelpers.SetConsultHistory(this, new FormConsultHistory());
+				}
+				child = childFormConsultHistory;
+			}
+			else if (mode == MODE_RESERVE)
+			{
+				if (childFormReserve == null || childFormReserve.IsDisposed)
+				{
+					FormHelpers.SetReserve(this, new FormReserve());
+				}
+				child = childFormReserve;
+			}
+			else if (mode == MODE_ACCOUNT)
+			{
+				if (childFormAccount == null || childFormAccount.IsDisposed)
+				{
+					FormHelpers.SetAccount(this, new FormAccount());
+				}
+				child = childFormAccount;
+			}
+			else if (mode == MODE_SALES)
+			{
+				if (childFormSales == null || childFormSales.IsDisposed)
+				{
+					FormHelpers.SetSales(this, new FormSales());
+				}
+				child = childFormSales;
+			}
+			else if (mode == MODE_SPREADSHEET)
+			{
+				if (childFormSpreadSheet == null || childFormSpreadSheet.IsDisposed)
+				{
+					FormHelpers.SetSpreadsheet(this, new FormSpreadsheet());
+				}
+				child = childFormSpreadSheet;
+			}
+			else if (mode == MODE_INSREZEPT)
+			{
+				if (childFormInsRezept == null || childFormInsRezept.IsDisposed)
+				{
+					FormHelpers.SetInsRezept(this, new FormInsRezept());
+				}
+				child = childFormInsRezept;
+			}
+			else if (mode == MODE_DM)
+			{
+				if (childFormDM == null || childFormDM.IsDisposed)
+				{
+					FormHelpers.SetDM(this, new FormDM());
+				}
+				child = childFormDM;
+			}
+			else if (mode == MODE_SPECLIST)
+			{
+				if (childFormSpecList == null || childFormSpecList.IsDisposed)
+				{
+					FormHelpers.SetSpecList(this, new FormSpecList());
+				}
+				child = childFormSpecList;
+			}
+			else if (mode == MODE_BIZ_VISIT_COUNT)
+			{
+				if (childFormBizVisitCount == null || childFormBizVisitCount.IsDisposed)
+				{
+					FormHelpers.SetBizVisitCount(this, new FormBizVisitCount());
+				}
+				child = childFormBizVisitCount;
+			}
+			else if (mode == MODE_BIZ_SALES_CUSTPETLIST)
+			{
+				if (childFormBizCustDataByRyokinNo == null || childFormBizCustDataByRyokinNo.IsDisposed)
+				{
+					FormHelpers.SetBizCustDataByRyokinNo(this, new FormBizCustDataByRyokinNo());
+				}
+				child = childFormBizCustDataByRyokinNo;
+			}
+			else if (mode == MODE_BIZ_SALES_BY_ITEM_BY_MONTH)
+			{
+				if (childFormBizByItemByMonth == null || childFormBizByItemByMonth.IsDisposed)
+				{
+					FormHelpers.SetBizByMonth(this, new FormBizByMonth());
+				}
+				child = childFormBizByItemByMonth;
+			}
 			if (child == null)
 			{
 				return;

@@ -62,7 +62,7 @@ namespace EvviZo
 			cmd.ExecuteNonQuery();
 		}
 
-		// The news the updater left (ac.nk): shown when it targets this PC and is within its term.
+		// The news the updater left (ac.nk): its page is shown when it targets this PC and is within its term.
 		private void rlo(string newsInfo)
 		{
 			if (!IsTargetMatched(newsInfo) || !IsNewsTermValid(newsInfo))
@@ -71,6 +71,7 @@ namespace EvviZo
 			}
 			using (DialogNews news = new DialogNews())
 			{
+				news.NewsPath = F(newsInfo, Conversions.ToString(global::g.kk.goci()));
 				news.ShowDialog(this);
 			}
 		}

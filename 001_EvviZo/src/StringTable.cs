@@ -4,7 +4,7 @@ namespace EvviZo
 {
 	// SQL parts and texts of DialogReserveAddFromCust. The reservation table's columns are named
 	// as FormReserve names its own (RESERVE_ID, PET_ID ... in capitals).
-	internal static class StringTable
+	internal static partial class StringTable
 	{
 		private static string Today()
 		{

@@ -109,6 +109,7 @@ namespace EvviZo
             this.Timer1 = new System.Windows.Forms.Timer(this.components);
             this.lblSelected_Day = new LabelCalendar();
             this._cals_cells_needs_init = new System.Windows.Forms.Button();
+            this._RepeatButton = new System.Windows.Forms.Button();
             this.pnl_days_56.SuspendLayout();
             this.pnl_days_46.SuspendLayout();
             this.pnl_days_36.SuspendLayout();
@@ -805,6 +806,14 @@ namespace EvviZo
             this._cals_cells_needs_init.UseVisualStyleBackColor = true;
             this._cals_cells_needs_init.Text = "Cals cells needs init";
             //
+            // RepeatButton
+            //
+            this._RepeatButton.Location = new System.Drawing.Point(346, 1888);
+            this._RepeatButton.Name = "RepeatButton";
+            this._RepeatButton.Size = new System.Drawing.Size(100, 30);
+            this._RepeatButton.UseVisualStyleBackColor = true;
+            this._RepeatButton.Text = "Repeat Button";
+            //
             // UserCtrlCalendarLarge
             //
             this.ClientSize = new System.Drawing.Size(1184, 1976);
@@ -906,6 +915,7 @@ namespace EvviZo
             this.Controls.Add(this.btn_today);
             this.Controls.Add(this.lblSelected_Day);
             this.Controls.Add(this._cals_cells_needs_init);
+            this.Controls.Add(this._RepeatButton);
             this.Name = "UserCtrlCalendarLarge";
             this.Text = "";
             this.pnl_days_01.ResumeLayout(false);

@@ -16,6 +16,11 @@ namespace EvviZo
                 return;
             }
             CreateCalendarCells();
+            // The day cells lie over the designer's placeholder panels.
+            foreach (PanelCalendar pnlDay in _PanelCalendar)
+            {
+                pnlDay.BringToFront();
+            }
             if (_StartDate == "")
             {
                 _StartDate = DateTime.Today.AddYears(-10).ToString("yyyy/M/d");
@@ -38,7 +43,7 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                MessageBox.Show(ex.Message);
+                global::w.e.xho(ex.Message);
             }
             _IsInitialized = true;
         }
@@ -138,8 +143,15 @@ namespace EvviZo
             DrawCalendar(_SelectedDate);
             if (otherMonth)
             {
-                SetReserveData();
-                SetToDoData();
+                try
+                {
+                    SetReserveData();
+                    SetToDoData();
+                }
+                catch (Exception ex)
+                {
+                    global::w.e.xho(ex.Message);
+                }
             }
         }
 

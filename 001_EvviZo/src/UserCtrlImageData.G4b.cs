@@ -292,6 +292,7 @@ namespace EvviZo
 
 		private void pbx_img_Click(object sender, EventArgs e)
 		{
+			g_Thumbs.setActiveFilename(m_ImgFullFilename);
 		}
 
 		private void MoviePictureBox_MouseDoubleClick(object sender, MouseEventArgs e)
@@ -304,6 +305,24 @@ namespace EvviZo
 
 		private void UserCtrlImageData_Load(object sender, EventArgs e)
 		{
+		}
+
+		/// <summary>
+		/// The thumbnail last clicked among all image panes: only it answers a right click.
+		/// </summary>
+		private static class g_Thumbs
+		{
+			private static string s_active_filename = "";
+
+			internal static string getActiveFilename()
+			{
+				return s_active_filename;
+			}
+
+			internal static void setActiveFilename(string filename)
+			{
+				s_active_filename = filename;
+			}
 		}
 	}
 }

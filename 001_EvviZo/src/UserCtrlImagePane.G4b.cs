@@ -210,5 +210,24 @@ namespace EvviZo
 		private void UserCtrlImagePane_Enter(object sender, EventArgs e)
 		{
 		}
+
+		// The names the karte's image list reads: the kind of the pane's item, its file and its number.
+		internal string ImageType
+		{
+			get { return imgEventCD; }
+			set { imgEventCD = value; }
+		}
+
+		internal string FileName
+		{
+			get { return imgFileName; }
+			set { imgFileName = value; }
+		}
+
+		internal int SequenceNo
+		{
+			get { return fileNo; }
+			set { fileNo = value; }
+		}
 	}
 }

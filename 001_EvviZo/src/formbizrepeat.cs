@@ -1,7 +1,5 @@
 namespace EvviZo
 {
-    using global::a.ab.Forms;
-
     public partial class FormBizRepeat
     {
         public FormBizRepeat()
@@ -21,7 +19,7 @@ namespace EvviZo
             {
                 // Back button only reactivates the existing sales child form; this form stays
                 // open.
-                MDIParentStart.childFormSales.Activate();
+                global::a.ab.Forms.MDIParentStart.childFormSales.Activate();
             }
     }
 }

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[743204];
+        private static readonly object trw = new byte[745732];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -10391,17 +10391,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 630756, 32);
         }
 
-        internal static object yhg()
+        internal static string yhg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 630788, 32);
         }
 
-        internal static object yhh()
+        internal static string yhh()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 630820, 32);
         }
 
-        internal static object yhi()
+        internal static string yhi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 630852, 32);
         }
@@ -12706,7 +12706,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 645572, 32);
         }
 
-        internal static object abpn()
+        internal static string abpn()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 645604, 32);
         }
@@ -15841,7 +15841,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665636, 32);
         }
 
-        internal static object ahvr()
+        internal static string ahvr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 665668, 32);
         }
@@ -25336,7 +25336,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 726404, 32);
         }
 
-        internal static object atoi()
+        internal static string atoi()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 726436, 32);
         }
@@ -27954,6 +27954,401 @@ namespace g
         internal static object gzqj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 743172, 32);
+        }
+
+        internal static object goap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743204, 32);
+        }
+
+        internal static object goaq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743236, 32);
+        }
+
+        internal static object aaod()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743268, 32);
+        }
+
+        internal static object aaoe()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743300, 32);
+        }
+
+        internal static object abgj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743332, 32);
+        }
+
+        internal static object abgk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743364, 32);
+        }
+
+        internal static object abgl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743396, 32);
+        }
+
+        internal static object aceh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743428, 32);
+        }
+
+        internal static object acej()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743460, 32);
+        }
+
+        internal static object aeap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743492, 32);
+        }
+
+        internal static object aefo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743524, 32);
+        }
+
+        internal static object ahti()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743556, 32);
+        }
+
+        internal static object ahtj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743588, 32);
+        }
+
+        internal static object ahwc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743620, 32);
+        }
+
+        internal static object aioc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743652, 32);
+        }
+
+        internal static object akxt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743684, 32);
+        }
+
+        internal static object akxu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743716, 32);
+        }
+
+        internal static object arlh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743748, 32);
+        }
+
+        internal static object asbi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743780, 32);
+        }
+
+        internal static object asbj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743812, 32);
+        }
+
+        internal static object asbk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743844, 32);
+        }
+
+        internal static object asbl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743876, 32);
+        }
+
+        internal static object asgk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743908, 32);
+        }
+
+        internal static object asgl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743940, 32);
+        }
+
+        internal static object asgm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 743972, 32);
+        }
+
+        internal static object asgn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744004, 32);
+        }
+
+        internal static object asgo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744036, 32);
+        }
+
+        internal static object auiy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744068, 32);
+        }
+
+        internal static object aulo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744100, 32);
+        }
+
+        internal static object aulp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744132, 32);
+        }
+
+        internal static object aulq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744164, 32);
+        }
+
+        internal static object aulr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744196, 32);
+        }
+
+        internal static object aune()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744228, 32);
+        }
+
+        internal static object aunf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744260, 32);
+        }
+
+        internal static object aung()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744292, 32);
+        }
+
+        internal static object aunl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744324, 32);
+        }
+
+        internal static object aunm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744356, 32);
+        }
+
+        internal static object auof()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744388, 32);
+        }
+
+        internal static object auog()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744420, 32);
+        }
+
+        internal static object gtac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744452, 32);
+        }
+
+        internal static object gtad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744484, 32);
+        }
+
+        internal static object gtae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744516, 32);
+        }
+
+        internal static object gtaf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744548, 32);
+        }
+
+        internal static object gtag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744580, 32);
+        }
+
+        internal static object gtah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744612, 32);
+        }
+
+        internal static object gtai()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744644, 32);
+        }
+
+        internal static object gtaj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744676, 32);
+        }
+
+        internal static object gtak()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744708, 32);
+        }
+
+        internal static object gtal()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744740, 32);
+        }
+
+        internal static object yiu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744772, 32);
+        }
+
+        internal static object gyaak()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744804, 32);
+        }
+
+        internal static object gyaal()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744836, 32);
+        }
+
+        internal static object gocg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744868, 32);
+        }
+
+        internal static object goch()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744900, 32);
+        }
+
+        internal static object gxbzz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744932, 32);
+        }
+
+        internal static object goci()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744964, 32);
+        }
+
+        internal static object gxbzy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 744996, 32);
+        }
+
+        internal static object g7aa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745028, 32);
+        }
+
+        internal static object g7ab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745060, 32);
+        }
+
+        internal static object g7ac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745092, 32);
+        }
+
+        internal static object g7ad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745124, 32);
+        }
+
+        internal static object gxbya()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745156, 32);
+        }
+
+        internal static object gxbyb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745188, 32);
+        }
+
+        internal static object gxbyc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745220, 32);
+        }
+
+        internal static object gxbyd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745252, 32);
+        }
+
+        internal static object gxbye()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745284, 32);
+        }
+
+        internal static object gxbyf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745316, 32);
+        }
+
+        internal static object gxbyg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745348, 32);
+        }
+
+        internal static object gxbyh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745380, 32);
+        }
+
+        internal static object gxbyi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745412, 32);
+        }
+
+        internal static object gxbyj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745444, 32);
+        }
+
+        internal static object gxbyk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745476, 32);
+        }
+
+        internal static object gtam()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745508, 32);
+        }
+
+        internal static object gtan()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745540, 32);
+        }
+
+        internal static object gtao()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745572, 32);
+        }
+
+        internal static object gtap()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745604, 32);
+        }
+
+        internal static object gtaq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745636, 32);
+        }
+
+        internal static object gtar()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745668, 32);
+        }
+
+        internal static object gtas()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745700, 32);
         }
     }
 }

@@ -297,7 +297,7 @@ namespace w
 				// Loads only on first use. A null check cannot detect a table that loaded empty.
 				if (e.rnz == null)
 				{
-					LoadSys();
+					LoadSysTable();
 				}
 				bool isZero = true;
 				try
@@ -352,7 +352,7 @@ namespace w
 				}
 				else if (xfk(extension + (string)kk.abjr()))
 				{
-					command = w(extension, verb);
+					command = GetClassesRootCommand(extension, verb);
 				}
 				else
 				{
@@ -363,7 +363,7 @@ namespace w
 					}
 					else
 					{
-						command = w(progId, verb);
+						command = GetClassesRootCommand(progId, verb);
 					}
 				}
 				return command;
@@ -371,7 +371,7 @@ namespace w
 
 			internal static string FindOpenCommand(string fileName)
 			{
-				string command = FindAssociatedCommand(fileName, (string)kk.abjp());
+				string command = FindCommandForFile(fileName, (string)kk.abjp());
 				return command;
 			}
 
@@ -687,8 +687,8 @@ namespace w
 				// field.
 				content.Append(patientId.PadRight(16, ' '));
 				content.Append((string)kk.abij());
-				content.Append(GetVitaCRByteStr_Wide(lastName, firstName));
-				content.Append(GetVitaCRByteStr_Narrow(lastNameKana, firstNameKana));
+				content.Append(GetWideNameText(lastName, firstName));
+				content.Append(GetNarrowNameText(lastNameKana, firstNameKana));
 				content.Append(detail);
 				string noteText;
 				// An empty note is replaced by a fixed value. A null note does not match this

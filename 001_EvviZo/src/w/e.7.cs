@@ -918,29 +918,5 @@ namespace w
                 }
             }
         }
-        /// <summary>
-        /// Appends str as one line with no time stamp, under the same CheckLogFile condition as
-        /// WriteErrorLog.
-        /// </summary>
-        internal static void AppendLog(string str)
-        {
-            if (!CheckLogFile()) { }
-            else
-            {
-                StreamWriter streamWriter = new StreamWriter(rqn, true);
-                try
-                {
-                    streamWriter.WriteLine(str);
-                    streamWriter.Close();
-                }
-                finally
-                {
-                    if (streamWriter != null)
-                    {
-                        ((IDisposable)streamWriter).Dispose();
-                    }
-                }
-            }
-        }
     }
 }

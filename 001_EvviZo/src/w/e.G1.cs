@@ -8,6 +8,22 @@ namespace w
 	// The main window's and Home's names on e (FormHome calls e as PublicFunction).
 	static partial class e
 	{
+		// The measurement-log import and the test log of e.7.cs: fields per imported row, the last
+		// worker and model written, the warning file (without ".txt") and the error log.
+		private static int rqj = 25;
+
+		private static string rqk = "";
+
+		private static string rql = "";
+
+		private static string rqm = Conversions.ToString(global::g.kk.gocg());
+
+		private static string rqn = Conversions.ToString(global::g.kk.goch());
+
+		// The stored credentials (EnumServices).
+		[System.Runtime.InteropServices.DllImport("advapi32.dll", EntryPoint = "CredEnumerateW", CharSet = System.Runtime.InteropServices.CharSet.Unicode, SetLastError = true)]
+		private static extern bool a(string filter, int flag, ref int count, ref IntPtr credentials);
+
 		// F10 on Home: this PC's name and addresses and the program version.
 		internal static void ShowPCInfo()
 		{
@@ -39,6 +55,31 @@ namespace w
 		// Home's balloon timer: Home erases its balloon itself (EraseBaloon), no other timer runs.
 		internal static void DSKillTimer()
 		{
+		}
+
+		// Before another program runs from the utilities: pending window messages are handled first.
+		internal static void PrepareExternalRun()
+		{
+			Application.DoEvents();
+		}
+
+		// Starts another program; false when it is missing or does not start.
+		internal static bool RunExternal(string path)
+		{
+			try
+			{
+				string fullPath = System.IO.Path.GetFullPath(path);
+				if (!System.IO.File.Exists(fullPath))
+				{
+					return false;
+				}
+				System.Diagnostics.Process.Start(fullPath);
+				return true;
+			}
+			catch (Exception)
+			{
+				return false;
+			}
 		}
 
 		// Steps whose work is not in this tree: they change nothing.

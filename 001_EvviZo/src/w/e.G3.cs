@@ -52,8 +52,8 @@ namespace w
 			global::a.ab.Forms.MDIParentStart.m_karte_no = karte_no;
 		}
 
-		// The links below hand a customer or pet to an outside program (CR / lab / shop links,
-		// reception follow-ups); their file layouts and SQL are not in this tree.
+		// The links below hand a customer or pet to an outside program (CR / lab / shop links);
+		// their file layouts are not in this tree.
 		internal static void xfr(string cust_no)
 		{
 			throw new NotSupportedException("xfr");
@@ -69,35 +69,81 @@ namespace w
 			throw new NotSupportedException("rqu");
 		}
 
-		internal static void a(List<string> karte_nos)
-		{
-			throw new NotSupportedException("a(List<string>)");
-		}
-
-		internal static void a(int pet_id, int mode)
+		// The insurance record export of a pet (E.4.cs holds it; while E.4.cs is left out of the
+		// build this stands in, and goes when E.4.cs joins).
+		internal static bool a(int pet_id, int hoken_mode)
 		{
 			throw new NotSupportedException("a(int, int)");
 		}
 
+		// The CR link (ag.xis) for every karte added at once, as FormCustInfo sends one (xfb).
+		internal static void a(List<string> karte_nos)
+		{
+			foreach (string karte_no in karte_nos)
+			{
+				xfb(karte_no);
+			}
+		}
+
+		// The reception's names for HasVisitMemo and ShowVisitMemoList: a customer with visit
+		// memos gets the memo list when a visit is added.
 		internal static bool F(int customer_id)
 		{
-			throw new NotSupportedException("F(int)");
+			return HasVisitMemo(customer_id);
 		}
 
 		internal static void xin(int customer_id)
 		{
-			throw new NotSupportedException("xin");
+			ShowVisitMemoList(customer_id);
 		}
 
-		// INSERT of a new customer / pet (the caller appends the id query).
+		// INSERT of a new customer / pet (the caller appends the id query); the same statements
+		// as FormReceptionEpark.BuildInsertCustomerSql / BuildInsertPetSql, stamped with now.
 		internal static string xhe(string cust_no, string cust_name_family, string cust_name_first, string now)
 		{
-			throw new NotSupportedException("xhe");
+			System.Text.StringBuilder sb = new System.Text.StringBuilder();
+			sb.Append(((string)global::g.kk.zej()) + ac.TBL_CUSTDATA);
+			foreach (object part in new object[] { global::g.kk.aarv(), global::g.kk.zgb(), global::g.kk.aarw(), global::g.kk.aarx(), global::g.kk.aary(), global::g.kk.aarz(), global::g.kk.aasa(), global::g.kk.aasb(), global::g.kk.aasc(), global::g.kk.aasd(), global::g.kk.aase(), global::g.kk.aasf(), global::g.kk.aasg(), global::g.kk.aash(), global::g.kk.aasi(), global::g.kk.aasj(), global::g.kk.aask(), global::g.kk.aasl(), global::g.kk.aasm(), global::g.kk.aasn(), global::g.kk.aaso(), global::g.kk.aasp(), global::g.kk.aasq(), global::g.kk.aasr(), global::g.kk.aass(), global::g.kk.aast(), global::g.kk.aasu(), global::g.kk.aasv(), global::g.kk.aasw(), global::g.kk.aasx(), global::g.kk.aasy(), global::g.kk.aasz(), global::g.kk.aata(), global::g.kk.aatb(), global::g.kk.aatc(), global::g.kk.zfh() })
+			{
+				sb.Append((string)part);
+			}
+			sb.Append(GetClinicNo());
+			sb.Append(((string)global::g.kk.zfi()) + SqlQuote(cust_no) + ((string)global::g.kk.ydw()));
+			sb.Append(((string)global::g.kk.zfi()) + SqlQuote(cust_name_family) + ((string)global::g.kk.ydw()));
+			sb.Append(((string)global::g.kk.zfi()) + SqlQuote(cust_name_first) + ((string)global::g.kk.ydw()));
+			for (int col = 0; col < 30; col++)
+			{
+				sb.Append((string)global::g.kk.zhq());
+			}
+			sb.Append(((string)global::g.kk.zfi()) + SqlQuote(now) + ((string)global::g.kk.ydw()));
+			sb.Append((string)global::g.kk.ytg());
+			sb.Append(((string)global::g.kk.agrg()) + ac.TBL_CUSTDATA + ((string)global::g.kk.agrh()));
+			return sb.ToString();
 		}
 
 		internal static string a(int customer_id, string karte_no, string pet_name, string now)
 		{
-			throw new NotSupportedException("a(int, string, string, string)");
+			string cust_no = karte_no.Split('-')[0];
+			string SQL = ((string)global::g.kk.zej()) + ac.TBL_PETDATA;
+			foreach (object part in new object[] { global::g.kk.aarr(), global::g.kk.zgb(), global::g.kk.zge(), global::g.kk.zgf(), global::g.kk.aars(), global::g.kk.zgg(), global::g.kk.aaru(), global::g.kk.zfh() })
+			{
+				SQL = SQL + ((string)part);
+			}
+			SQL = SQL + customer_id.ToString();
+			SQL = SQL + ((string)global::g.kk.zfi()) + SqlQuote(cust_no) + ((string)global::g.kk.ydw());
+			SQL = SQL + ((string)global::g.kk.zfi()) + SqlQuote(karte_no) + ((string)global::g.kk.ydw());
+			SQL = SQL + ((string)global::g.kk.zfi()) + SqlQuote(pet_name) + ((string)global::g.kk.ydw());
+			SQL = SQL + ((string)global::g.kk.zhq());
+			SQL = SQL + ((string)global::g.kk.zhq());
+			SQL = SQL + ((string)global::g.kk.zfi()) + SqlQuote(now) + ((string)global::g.kk.ydw());
+			SQL = SQL + ((string)global::g.kk.ytg());
+			SQL = SQL + ((string)global::g.kk.agrg()) + ac.TBL_PETDATA + ((string)global::g.kk.agrh());
+			return SQL;
+		}
+
+		private static string SqlQuote(string value)
+		{
+			return (value ?? "").Replace("'", "''");
 		}
 
 		// Starts the reminder tool (its path is rqi).

@@ -22,6 +22,14 @@ namespace w
 		}
 
 		/// <summary>
+		/// 印刷の途中経過を記録する (トレースに時刻付きで書く)
+		/// </summary>
+		internal static void xif(object message)
+		{
+			System.Diagnostics.Trace.WriteLine(System.DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss.fff ") + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(message));
+		}
+
+		/// <summary>
 		/// PDF を開くソフトが登録されているか (拡張子 .pdf の関連付け)
 		/// </summary>
 		internal static bool IsExistPdf()

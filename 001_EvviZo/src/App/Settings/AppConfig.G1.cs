@@ -2,7 +2,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace App.Settings
 {
-    // Names the main window reads (its database upgrade steps through ModUtility, the screen scale) that AppConfig does not hold.
+    // Names the main window and its Home dialogs read (database upgrade steps through ModUtility, screen scale,
+    // update installer, B6 order page, utility list) that AppConfig does not hold.
     internal partial class AppConfig
     {
         internal static string M_DBConnect
@@ -44,5 +45,11 @@ namespace App.Settings
 
         // The portable installer DialogUpdateFileInfo opens.
         internal static readonly string PERTABLE_INSTALLER_RDS_PATH = Conversions.ToString(ResourceStrings.goao());
+
+        // The B6 form order page DialogB6Order opens.
+        internal static readonly string URI_B6_ORDER = Conversions.ToString(ResourceStrings.goap());
+
+        // The list of utilities DialogUtilitySelect offers (CSV).
+        internal static readonly string UtilityListPath = Conversions.ToString(ResourceStrings.goaq());
     }
 }

@@ -24,5 +24,9 @@ namespace App.Settings
         internal static readonly string HtmlWidthNormal = Conversions.ToString(ResourceStrings.gyaai());
 
         internal static readonly string HtmlWidthZoom125 = Conversions.ToString(ResourceStrings.gyaaj());
+
+        internal static readonly string od = Conversions.ToString(ResourceStrings.gyaak());
+
+        internal static readonly string pf = Conversions.ToString(ResourceStrings.gyaal());
     }
 }

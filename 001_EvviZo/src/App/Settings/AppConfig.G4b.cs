@@ -91,6 +91,27 @@ namespace App.Settings
 
         internal static readonly string CBBX_ITEM_ALL = Conversions.ToString(ResourceStrings.gxbbq());
 
+        internal static readonly string TBL_IMAGE_FILES = Conversions.ToString(ResourceStrings.gxbzz());
+
+        internal static string CONNECTION_STRING
+        {
+            get
+            {
+                return ConnectionString;
+            }
+        }
+
+        // The word category of the inquiry templates in the custom dictionary.
+        internal static readonly string EformTemplateWordCat = Conversions.ToString(ResourceStrings.gxbzy());
+
+        internal static string SqlConn
+        {
+            get
+            {
+                return ConnectionString;
+            }
+        }
+
         internal const string SQL_DB_DATETIMEFORMAT = "yyyy/MM/dd HH:mm:ss";
 
         // Appended to "select " after an INSERT on the same command: the id of the new row.

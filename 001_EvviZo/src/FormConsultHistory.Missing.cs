@@ -1,0 +1,1288 @@
+using System;
+
+namespace EvviZo
+{
+	public partial class FormConsultHistory : System.Windows.Forms.Form
+	{
+		// Members the pieces call that no piece of the class holds; each names its callers. Until
+		// their bodies are written from the callers they refuse, as the support layer does (w/e.G2.cs).
+
+		// .8.Designer.cs:660, .9.cs:254
+		private void __n1df697c51d78b5ec8221f245(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.__n1df697c51d78b5ec8221f245");
+		}
+
+		// .16.cs:86
+		private bool __n2c624232cdd221771294dfbb(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.__n2c624232cdd221771294dfbb");
+		}
+
+		// .9.designer.cs:536
+		private void __n2c624232cdd221771294dfbb(bool p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.__n2c624232cdd221771294dfbb");
+		}
+
+		// .16.cs:533
+		private void __n46962826b2e1c7df519fc55d(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
+		}
+
+		// .15.cs:130
+		private void __n7902699be42c8a8e46fbbb45(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.__n7902699be42c8a8e46fbbb45");
+		}
+
+		// .14.Designer.cs:515
+		private void __nef2d127de37b942baad06145(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.__nef2d127de37b942baad06145");
+		}
+
+		// 8.Designer.cs:287
+		private int a(EvviZo.DialogFilariaAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 8.Designer.cs:458
+		private int a(EvviZo.DialogKyokenAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 8.Designer.cs:636
+		private int a(EvviZo.DialogFilariaExamAdd p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 8.Designer.cs:681
+		private int a(EvviZo.DialogNekoExamAdd p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 8.Designer.cs:758
+		private int a(EvviZo.DialogNyoExamAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .12.cs:370
+		private int a(string p0, System.Data.SqlClient.SqlCommand p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .13.cs:663
+		private string a(System.Collections.Generic.List<int> p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .13.cs:683
+		private string a(System.Data.DataTable p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .14.Designer.cs:518
+		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .14.Designer.cs:624, .14.Designer.cs:691
+		private void a(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .14.Designer.cs:737
+		private C1.C1Report.C1Report a(string p0, System.Data.DataRow p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .15.cs:148, .15.cs:178, .15.cs:208, .15.cs:238
+		private void a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .16.cs:658
+		private int a(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .9.designer.cs:423
+		private void a(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 2.cs:262
+		private void a(System.Data.SqlClient.SqlCommand p0, EvviZo.DataSet_Vital p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 2.cs:559
+		private void a(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .13.cs:311
+		private string a(System.Collections.Generic.List<string> p0, int p1, bool p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .14.Designer.cs:651, .14.Designer.cs:733
+		private void a(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .9.cs:245, .9.cs:264, .9.cs:395, .9.cs:414
+		private bool a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .15.Designer.cs:167
+		private void a(System.Data.SqlClient.SqlCommand p0, int p1, int p2, int p3)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// 2.cs:555
+		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
+		// .13.cs:352
+		private string b(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.b");
+		}
+
+		// .8.cs:760
+		private string BindImagePageList(System.Collections.Generic.List<string> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.BindImagePageList");
+		}
+
+		// .8.cs:759
+		private string BindImageToArea(System.Collections.Generic.List<string> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.BindImageToArea");
+		}
+
+		// .8.cs:758
+		private string BuildImageAreaHeader(System.Data.DataRow p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.BuildImageAreaHeader");
+		}
+
+		// .3.cs:45
+		private object c(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.c");
+		}
+
+		// .10.cs:175, .10.cs:194, .10.cs:336, .10.cs:355
+		private bool checkConsultCertificateOutput(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkConsultCertificateOutput");
+		}
+
+		// .7.cs:372, .7.cs:392, .7.cs:400
+		private bool CheckIsConsultDate(string p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.CheckIsConsultDate");
+		}
+
+		// .10.cs:757
+		private bool checkMemoFilaria(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoFilaria");
+		}
+
+		// .10.cs:765
+		private bool checkMemoKyoken(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoKyoken");
+		}
+
+		// .10.cs:761
+		private bool checkMemoNomi(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoNomi");
+		}
+
+		// .10.cs:729
+		private bool checkMemoType1(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoType1");
+		}
+
+		// .10.cs:733
+		private bool checkMemoType2(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoType2");
+		}
+
+		// .10.cs:737
+		private bool checkMemoType3(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoType3");
+		}
+
+		// .10.cs:741
+		private bool checkMemoType4(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoType4");
+		}
+
+		// .10.cs:745
+		private bool checkMemoType5(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoType5");
+		}
+
+		// .10.cs:749
+		private bool checkMemoType6(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoType6");
+		}
+
+		// .10.cs:753
+		private bool checkMemoVaccine(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkMemoVaccine");
+		}
+
+		// .7.cs:34, .7.cs:360
+		private bool CheckSelectedDate(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.CheckSelectedDate");
+		}
+
+		// .18.Designer.cs:551
+		private void checkUpdateOrInsertDetial(EvviZo.DataSet_Vital p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.checkUpdateOrInsertDetial");
+		}
+
+		// .16.Designer.cs:124
+		private void ClearHistoryView()
+		{
+			throw new NotSupportedException("FormConsultHistory.ClearHistoryView");
+		}
+
+		// .17.cs:357
+		private void ClearImageSelection()
+		{
+			throw new NotSupportedException("FormConsultHistory.ClearImageSelection");
+		}
+
+		// .17.cs:412
+		private void copyPic(EvviZo.UserCtrlImagePane p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.copyPic");
+		}
+
+		// .10.cs:183
+		private void createHeartGuardFirstSettingToolStripMenuItem(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItem");
+		}
+
+		// .10.cs:651
+		private void createHeartGuardFirstSettingToolStripMenuItem_Kyoken(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItem_Kyoken");
+		}
+
+		// .10.cs:346
+		private void createHeartGuardFirstSettingToolStripMenuItemFilaria(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItemFilaria");
+		}
+
+		// .10.cs:476
+		private void createHeartGuardFirstSettingToolStripMenuItemNomi(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItemNomi");
+		}
+
+		// .5.cs:108
+		private void displayBenCurrent(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.displayBenCurrent");
+		}
+
+		// .18.Designer.cs:310, .18.Designer.cs:335
+		private void DispRegDatetime()
+		{
+			throw new NotSupportedException("FormConsultHistory.DispRegDatetime");
+		}
+
+		// .8.cs:620
+		private void ExecuteCeiteDisp(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExecuteCeiteDisp");
+		}
+
+		// .8.cs:608
+		private void ExecuteCreateXray(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExecuteCreateXray");
+		}
+
+		// .8.cs:624
+		private void ExecuteHoukaDisp(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExecuteHoukaDisp");
+		}
+
+		// .10.cs:700
+		private void executeMemo(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.executeMemo");
+		}
+
+		// .8.cs:616
+		private void ExecutePlanDisp(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExecutePlanDisp");
+		}
+
+		// .8.cs:628
+		private void ExecuteSaison(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExecuteSaison");
+		}
+
+		// .8.cs:612
+		private void ExecuteWebKarte(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExecuteWebKarte");
+		}
+
+		// .7.Designer.cs:1036
+		private bool ExistsConsultHistory(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.ExistsConsultHistory");
+		}
+
+		// .13.cs:255
+		private string F(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.F");
+		}
+
+		// .15.cs:484, .15.cs:609, .15.cs:620, .15.cs:630
+		private void F(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.F");
+		}
+
+		// .8.cs:497
+		private void FlowLayoutPanelResize()
+		{
+			throw new NotSupportedException("FormConsultHistory.FlowLayoutPanelResize");
+		}
+
+		// .10.cs:178, .10.cs:197, .10.cs:339, .10.cs:358
+		private void focusSearchText()
+		{
+			throw new NotSupportedException("FormConsultHistory.focusSearchText");
+		}
+
+		// .15.cs:638, .8.Designer.cs:671
+		private bool G(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.G");
+		}
+
+		// .7.cs:347
+		private C1.Win.C1FlexGrid.C1FlexGrid getCurrentActiveGridView(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.getCurrentActiveGridView");
+		}
+
+		// .5.cs:101
+		private int getGABenRowIdx(EvviZo.DialogBenExamAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.getGABenRowIdx");
+		}
+
+		// .17.cs:557
+		private void getGridData(System.Data.DataTable p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.getGridData");
+		}
+
+		// .8.cs:761
+		private string GetHtmlResultKantaiImageBtm(System.Collections.Generic.List<string> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.GetHtmlResultKantaiImageBtm");
+		}
+
+		// .17.cs:452
+		private System.Drawing.Image getImageDataFromByte(System.Data.DataRow p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.getImageDataFromByte");
+		}
+
+		// .13.cs:247
+		private string gq(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.gq");
+		}
+
+		// .14.Designer.cs:593
+		private C1.C1Report.C1Report gq(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.gq");
+		}
+
+		// .8.cs:436
+		private void HistoryDisp(EvviZo.UserCtrlImageData p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.HistoryDisp");
+		}
+
+		// 2.cs:369
+		private void i(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.i");
+		}
+
+		// .8.cs:498
+		private void ImageDataListResize()
+		{
+			throw new NotSupportedException("FormConsultHistory.ImageDataListResize");
+		}
+
+		// .18.Designer.cs:617, .18.Designer.cs:650
+		private string insertESpecCommand(int p0, EvviZo.DataSet_Vital p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.insertESpecCommand");
+		}
+
+		// .18.Designer.cs:543
+		private string insertSpecCommand(EvviZo.DataSet_Vital p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.insertSpecCommand");
+		}
+
+		// .18.Designer.cs:639
+		private object insertSpecQuery(EvviZo.DataSet_Vital p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.insertSpecQuery");
+		}
+
+		// .18.Designer.cs:541
+		private bool isAddNew(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.isAddNew");
+		}
+
+		// .7.cs:37
+		private bool isExistNomi(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.isExistNomi");
+		}
+
+		// .15.cs:602, .15.cs:622, .15.cs:645, .15.cs:659
+		private bool K(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.K");
+		}
+
+		// .16.Designer.cs:442
+		private void LoadConsultTables()
+		{
+			throw new NotSupportedException("FormConsultHistory.LoadConsultTables");
+		}
+
+		// .18.Designer.cs:552
+		private void LockCheckAnotherLock(string p0, ref w.a p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.LockCheckAnotherLock");
+		}
+
+		// .18.Designer.cs:559
+		private void LockDispose()
+		{
+			throw new NotSupportedException("FormConsultHistory.LockDispose");
+		}
+
+		// 2.cs:535
+		private void m(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.m");
+		}
+
+		// .8.cs:87
+		private C1.C1Report.C1Report MakeBenSubReport(string p0, System.Data.DataRow p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.MakeBenSubReport");
+		}
+
+		// .8.cs:79
+		private C1.C1Report.C1Report MakeNyoSubReport(string p0, System.Data.DataRow p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.MakeNyoSubReport");
+		}
+
+		// .8.cs:604
+		private void MovejpgPageScroll(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.MovejpgPageScroll");
+		}
+
+		// .8.cs:600
+		private void MovejpgPageScrollEx(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.MovejpgPageScrollEx");
+		}
+
+		// .8.cs:592
+		private void MoveWebPageScroll(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.MoveWebPageScroll");
+		}
+
+		// .8.cs:588
+		private void MovewebPageScrollEx(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.MovewebPageScrollEx");
+		}
+
+		// .12.cs:319
+		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.nak");
+		}
+
+		// .13.cs:667
+		private string nak(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.nak");
+		}
+
+		// .13.cs:679
+		private string nak(System.Collections.Generic.List<int> p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.nak");
+		}
+
+		// .14.Designer.cs:759
+		private C1.C1Report.C1Report nak(string p0, EvviZo.DialogPrintSettingCertiNyoBen p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.nak");
+		}
+
+		// .9.cs:853
+		private string nak(System.Collections.Generic.List<int> p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.nak");
+		}
+
+		// .8.cs:499
+		private void NavigationButtonsResize()
+		{
+			throw new NotSupportedException("FormConsultHistory.NavigationButtonsResize");
+		}
+
+		// .16.cs:468, .16.cs:539, .16.cs:544, .16.cs:607
+		private void nca(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.nca");
+		}
+
+		// .17.cs:554
+		private void NotEditingDataGridViewChangeProcess()
+		{
+			throw new NotSupportedException("FormConsultHistory.NotEditingDataGridViewChangeProcess");
+		}
+
+		// .5.cs:165, .9.cs:608
+		private void O(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.O");
+		}
+
+		// .18.Designer.cs:522
+		private void PassCommand(object p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.PassCommand");
+		}
+
+		// .17.cs:344
+		private void pic_DoubleClick(EvviZo.UserCtrlImagePane p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.pic_DoubleClick");
+		}
+
+		// .10.cs:555
+		private string prepareTemplate(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.prepareTemplate");
+		}
+
+		// .10.cs:162, .10.cs:326, .10.cs:456, .10.cs:632
+		private void printMainLogic(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.printMainLogic");
+		}
+
+		// .13.cs:321
+		private string Q(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.Q");
+		}
+
+		// .15.cs:124
+		private void Q(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.Q");
+		}
+
+		// .13.cs:329
+		private string r(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.r");
+		}
+
+		// .7.cs:546
+		private void RefreshFilariaList()
+		{
+			throw new NotSupportedException("FormConsultHistory.RefreshFilariaList");
+		}
+
+		// .10.cs:688
+		private void refreshList()
+		{
+			throw new NotSupportedException("FormConsultHistory.refreshList");
+		}
+
+		// .10.cs:107, .10.cs:278, .10.cs:430, .10.cs:583
+		private void replaceCommonItems(ref string p0, string p1, int p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.replaceCommonItems");
+		}
+
+		// .16.Designer.cs:379, .16.Designer.cs:384, .16.Designer.cs:389, .16.Designer.cs:394
+		private bool RequestCountLimit(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.RequestCountLimit");
+		}
+
+		// .8.cs:596
+		private object RetrieveExaminationEvent()
+		{
+			throw new NotSupportedException("FormConsultHistory.RetrieveExaminationEvent");
+		}
+
+		// .17.cs:410
+		private void returnMail(EvviZo.UserCtrlImagePane p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.returnMail");
+		}
+
+		// .18.Designer.cs:312, .18.Designer.cs:337
+		private void selectchange_db_sainomi(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.selectchange_db_sainomi");
+		}
+
+		// .17.cs:358
+		private void SelectImagePane(EvviZo.UserCtrlImagePane p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.SelectImagePane");
+		}
+
+		// .8.cs:69
+		private void SetExamReportData(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.SetExamReportData");
+		}
+
+		// .16.Designer.cs:443
+		private void SetupHistoryGrid()
+		{
+			throw new NotSupportedException("FormConsultHistory.SetupHistoryGrid");
+		}
+
+		// .16.Designer.cs:125
+		private void ShowHistory(System.Collections.Generic.List<object> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.ShowHistory");
+		}
+
+		// .9.cs:509
+		private void T(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.T");
+		}
+
+		// .6.cs:270, .6.cs:293, .6.cs:383
+		private void U(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.U");
+		}
+
+		// .15.cs:112, 2.cs:532
+		private void u(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.u");
+		}
+
+		// .18.Designer.cs:612, .18.Designer.cs:625, .18.Designer.cs:645
+		private string updateESpecCommand(int p0, int p1, string p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.updateESpecCommand");
+		}
+
+		// .8.cs:596
+		private void UpdateImageJpgLoad(string p0, int p1, object p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.UpdateImageJpgLoad");
+		}
+
+		// .10.cs:703, .10.cs:708
+		private void updateMemoState(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.updateMemoState");
+		}
+
+		// .18.Designer.cs:547
+		private string upDateSpecCommand(EvviZo.DataSet_Vital p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.upDateSpecCommand");
+		}
+
+		// .15.cs:615, .8.Designer.cs:626
+		private bool v(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.v");
+		}
+
+		// .17.cs:350
+		private void View_Voice(EvviZo.UserCtrlImagePane p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.View_Voice");
+		}
+
+		// .8.Designer.cs:714, .9.cs:404
+		private void W(System.Data.DataRow p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.W");
+		}
+
+		// .13.cs:172
+		private void w0(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.w0");
+		}
+
+		// .9.designer.cs:543
+		private void w1cc(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.w1cc");
+		}
+
+		// .15.cs:250
+		private void w5(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.w5");
+		}
+
+		// .15.cs:160
+		private void w6(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.w6");
+		}
+
+		// .8.Designer.cs:463, .8.Designer.cs:616
+		private void wA(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wA");
+		}
+
+		// .15.cs:142, .8.Designer.cs:644, .9.cs:215
+		private void wa(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wa");
+		}
+
+		// .15.cs:220
+		private void wB(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wB");
+		}
+
+		// .15.cs:376
+		private void wC(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wC");
+		}
+
+		// .15.cs:118
+		private void wD(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wD");
+		}
+
+		// .15.cs:358
+		private void wE(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wE");
+		}
+
+		// .15.cs:370
+		private void wf(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wf");
+		}
+
+		// .15.cs:274
+		private void wH(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wH");
+		}
+
+		// .15.cs:316
+		private void wI(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wI");
+		}
+
+		// .15.cs:431
+		private void wi(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wi");
+		}
+
+		// .10.cs:311, .10.cs:343
+		private void willShowFilariaData()
+		{
+			throw new NotSupportedException("FormConsultHistory.willShowFilariaData");
+		}
+
+		// .10.cs:615, .10.cs:648
+		private void willShowKyotuData()
+		{
+			throw new NotSupportedException("FormConsultHistory.willShowKyotuData");
+		}
+
+		// .10.cs:474
+		private void willShowNomiData()
+		{
+			throw new NotSupportedException("FormConsultHistory.willShowNomiData");
+		}
+
+		// .10.cs:143, .10.cs:182
+		private void willShowVacData()
+		{
+			throw new NotSupportedException("FormConsultHistory.willShowVacData");
+		}
+
+		// .15.cs:304
+		private void wK(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wK");
+		}
+
+		// .15.cs:346
+		private void wk(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wk");
+		}
+
+		// .15.cs:214
+		private void wL(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wL");
+		}
+
+		// .15.cs:588
+		private void wm(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wm");
+		}
+
+		// .8.Designer.cs:292, .8.Designer.cs:369
+		private void wN(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wN");
+		}
+
+		// .15.cs:340
+		private void wn(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wn");
+		}
+
+		// .15.cs:190
+		private void wO(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wO");
+		}
+
+		// .15.cs:262
+		private void wo(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wo");
+		}
+
+		// .17.cs:165, .17.cs:556
+		private void WorksheetScrollLast()
+		{
+			throw new NotSupportedException("FormConsultHistory.WorksheetScrollLast");
+		}
+
+		// .15.cs:594
+		private void wP(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wP");
+		}
+
+		// .15.cs:286
+		private void wp(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wp");
+		}
+
+		// .15.Designer.cs:24
+		private void wpr()
+		{
+			throw new NotSupportedException("FormConsultHistory.wpr");
+		}
+
+		// .15.Designer.cs:26
+		private void wpv()
+		{
+			throw new NotSupportedException("FormConsultHistory.wpv");
+		}
+
+		// .11.cs:364
+		private void wpx()
+		{
+			throw new NotSupportedException("FormConsultHistory.wpx");
+		}
+
+		// .15.Designer.cs:28
+		private void wpz()
+		{
+			throw new NotSupportedException("FormConsultHistory.wpz");
+		}
+
+		// .11.cs:226
+		private int wq(EvviZo.DialogVaccineAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// 2.cs:260
+		private string wq(EvviZo.DataSet_Vital p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .12.cs:315
+		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .13.cs:675
+		private string wq(System.Collections.Generic.List<int> p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .14.Designer.cs:656
+		private C1.C1Report.C1Report wq(string p0, System.Data.DataRow p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .3.cs:485
+		private void wq(EvviZo.DataSet_Vital p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .9.cs:849
+		private string wq(System.Collections.Generic.List<int> p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .9.cs:274, .9.cs:422, .9.cs:527, .9.cs:626
+		private void wq(string p0, string p1, int p2)
+		{
+			throw new NotSupportedException("FormConsultHistory.wq");
+		}
+
+		// .9.cs:253
+		private void wqd()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqd");
+		}
+
+		// .15.Designer.cs:30
+		private void wqg()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqg");
+		}
+
+		// .9.cs:371, .9.cs:401
+		private void wqi()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqi");
+		}
+
+		// .6.cs:126, .6.cs:165, .8.Designer.cs:632, .8.Designer.cs:677
+		private void wqk()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqk");
+		}
+
+		// .9.cs:508
+		private void wqo()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqo");
+		}
+
+		// .9.cs:607
+		private void wqq()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqq");
+		}
+
+		// .12.designer.cs:501, .6.cs:62, .8.Designer.cs:426, .8.Designer.cs:733
+		private string wqv()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqv");
+		}
+
+		// .7.Designer.cs:941
+		private void wqw()
+		{
+			throw new NotSupportedException("FormConsultHistory.wqw");
+		}
+
+		// .15.cs:154
+		private void wR(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wR");
+		}
+
+		// .9.designer.cs:209
+		private void wra()
+		{
+			throw new NotSupportedException("FormConsultHistory.wra");
+		}
+
+		// .6.cs:127
+		private void wru()
+		{
+			throw new NotSupportedException("FormConsultHistory.wru");
+		}
+
+		// .7.Designer.cs:918
+		private void wse()
+		{
+			throw new NotSupportedException("FormConsultHistory.wse");
+		}
+
+		// .8.Designer.cs:46, .9.cs:248, .9.cs:267, .9.cs:398
+		private void wsh()
+		{
+			throw new NotSupportedException("FormConsultHistory.wsh");
+		}
+
+		// .11.cs:232
+		private void wsm()
+		{
+			throw new NotSupportedException("FormConsultHistory.wsm");
+		}
+
+		// .15.Designer.cs:22
+		private void wso()
+		{
+			throw new NotSupportedException("FormConsultHistory.wso");
+		}
+
+		// .15.cs:184
+		private void wT(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wT");
+		}
+
+		// .12.cs:467, .12.cs:488
+		private void wtf()
+		{
+			throw new NotSupportedException("FormConsultHistory.wtf");
+		}
+
+		// .12.cs:466, .12.cs:487
+		private void wtj()
+		{
+			throw new NotSupportedException("FormConsultHistory.wtj");
+		}
+
+		// .13.cs:117, .13.cs:147, .13.cs:154, .13.cs:162
+		private void wtk()
+		{
+			throw new NotSupportedException("FormConsultHistory.wtk");
+		}
+
+		// .19.designer.cs:135
+		private void wtu()
+		{
+			throw new NotSupportedException("FormConsultHistory.wtu");
+		}
+
+		// .15.cs:244
+		private void wU(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wU");
+		}
+
+		// .15.cs:548
+		private void wu(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wu");
+		}
+
+		// .21.designer.cs:758
+		private bool wug(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wug");
+		}
+
+		// .9.designer.cs:289
+		private string wuh(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wuh");
+		}
+
+		// .21.designer.cs:742
+		private int wum(EvviZo.DialogKensaAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wum");
+		}
+
+		// .12.cs:473
+		private System.Collections.Generic.IEnumerable<object> wup(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wup");
+		}
+
+		// .9.cs:872
+		private string wuu(int p0, string p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wuu");
+		}
+
+		// .16.cs:23, .6.cs:527, .6.cs:556
+		private bool wuv(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wuv");
+		}
+
+		// .16.cs:57
+		private bool wuw(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wuw");
+		}
+
+		// .13.cs:174
+		private void wV(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wV");
+		}
+
+		// .9.cs:233, .9.cs:385, .9.cs:492, .9.cs:591
+		private void wvk(string p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wvk");
+		}
+
+		// .9.cs:857
+		private string wvn(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wvn");
+		}
+
+		// .14.cs:488, .9.cs:767
+		private System.Collections.Generic.List<int> wvw(System.Collections.Generic.List<int> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wvw");
+		}
+
+		// .13.cs:173
+		private void wvx(object p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wvx");
+		}
+
+		// .14.cs:509, .9.cs:778
+		private System.Collections.Generic.List<int> wvy(System.Collections.Generic.List<int> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wvy");
+		}
+
+		// .21.designer.cs:748
+		private void wwe(int p0, int p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.wwe");
+		}
+
+		// .15.cs:322
+		private void wY(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wY");
+		}
+
+		// .15.cs:292
+		private void wZ(int p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.wZ");
+		}
+
+		// .14.cs:530, .9.cs:789
+		private System.Collections.Generic.List<int> x(System.Collections.Generic.List<int> p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.x");
+		}
+
+		// .3.cs:210
+		private int x(string p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.x");
+		}
+
+		// .13.cs:671
+		private string x(int p0, bool p1)
+		{
+			throw new NotSupportedException("FormConsultHistory.x");
+		}
+	}
+}

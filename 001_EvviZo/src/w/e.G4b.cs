@@ -1,0 +1,65 @@
+using System;
+using System.Windows.Forms;
+
+namespace w
+{
+	// Input-field helpers the e-karte's dialogs (DialogKensaAddEdit) wire through w.e: the same as EvviZo.FunctionLibrary.
+	internal partial class e
+	{
+		internal static void ChangeControlBackColor_Enter(object sender, EventArgs e)
+		{
+			EvviZo.FunctionLibrary.ChangeControlBackColor_Enter(sender, e);
+		}
+
+		internal static void ChangeControlBackColor_Leave(object sender, EventArgs e)
+		{
+			EvviZo.FunctionLibrary.ChangeControlBackColor_Leave(sender, e);
+		}
+
+		internal static void EnterKeyChangeTabKey(object sender, KeyEventArgs e)
+		{
+			EvviZo.FunctionLibrary.EnterKeyChangeTabKey(sender, e);
+		}
+
+		// Selects the field's text when it takes the focus.
+		internal static void a(object sender, EventArgs e)
+		{
+			EvviZo.FunctionLibrary.SelectText(sender, e);
+		}
+
+		// The name the urine/stool certificate dialog uses for storing a print setting under its key.
+		internal static void SetRegistry(string key, string name, string value)
+		{
+			SetRegValue(key, name, value);
+		}
+
+		// Puts the caret of the text box back at the given character index.
+		internal static void cursol_move_index_of_textbox(TextBox tbx, int index)
+		{
+			tbx.SelectionStart = Math.Max(0, Math.Min(index, tbx.TextLength));
+			tbx.SelectionLength = 0;
+			tbx.ScrollToCaret();
+		}
+
+		// Where the mouse pointer is on the screen.
+		internal static System.Drawing.Point get_cursor_position()
+		{
+			return Cursor.Position;
+		}
+
+		// Where the caret of the focused text box is (in the box), before the focus moves on.
+		internal static System.Drawing.Point xes()
+		{
+			Form form = Form.ActiveForm;
+			TextBoxBase box = form == null ? null : form.ActiveControl as TextBoxBase;
+			return box == null ? System.Drawing.Point.Empty : box.GetPositionFromCharIndex(box.SelectionStart);
+		}
+
+		// Puts the caret of the box back at the place xes gave.
+		internal static void a(TextBoxBase box, System.Drawing.Point caret)
+		{
+			box.SelectionStart = box.GetCharIndexFromPosition(caret);
+			box.SelectionLength = 0;
+		}
+	}
+}
