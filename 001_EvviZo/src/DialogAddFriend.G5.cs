@@ -13,5 +13,27 @@ namespace EvviZo
             this.tbx_tel1.Text = this.m_Tel1;
             this.lbl_tel1.Text = this.m_Tel1;
         }
+
+        // 友人（着信登録先）の登録: 表と列の名前は隠し文字列、値はパラメータで渡す
+        private void AddRegisterParameters(System.Data.SqlClient.SqlCommand cmd)
+        {
+            cmd.Parameters.AddWithValue("@name", this.tbx_name.Text);
+            cmd.Parameters.AddWithValue("@addr", this.tbx_addr.Text);
+            cmd.Parameters.AddWithValue("@tel1", this.tbx_tel1.Text);
+            cmd.Parameters.AddWithValue("@tel2", this.tbx_tel2.Text);
+            cmd.Parameters.AddWithValue("@memo", this.tbx_memo.Text);
+            cmd.Parameters.AddWithValue("@calling_id", this.m_CallingId);
+        }
+
+        private string GetRegisterSql1()
+        {
+            return (string)global::g.kk.g5fa() + w.ac.TBL_FRIEND + (string)global::g.kk.g5fb();
+        }
+
+        // 着信履歴の行に登録した名前を残す
+        private string GetRegisterSql2()
+        {
+            return (string)global::g.kk.g5fc() + w.ac.TBL_CALLHISTORY + (string)global::g.kk.g5fd();
+        }
     }
 }

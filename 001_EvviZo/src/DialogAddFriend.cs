@@ -47,6 +47,7 @@ namespace EvviZo
                 cmd.Transaction = cn.BeginTransaction();
                 try
                 {
+                    this.AddRegisterParameters(cmd);
                     cmd.CommandText = this.GetRegisterSql1();
                     cmd.ExecuteNonQuery();
                     cmd.CommandText = this.GetRegisterSql2();

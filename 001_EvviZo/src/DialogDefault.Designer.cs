@@ -9,7 +9,7 @@ using System.Windows.Forms;
 namespace EvviZo
 {
 	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
-	public class DialogDefault : Form
+	public partial class DialogDefault : Form
 	{
 		private IContainer components;
 

@@ -6,6 +6,11 @@ namespace EvviZo
 {
     public partial class DropDownSelectDataNonePvnt
     {
+        // The karte reads the drop-down's choice under its short names (in the fields' declaration order).
+        internal bool jxl => is_today;
+        internal bool jxm => is_setday;
+        internal bool jxn => is_none_date;
+
         // The pop-up's controls: "today", "set a day" and "no date" rows.
         private void jxr()
         {
@@ -37,7 +42,7 @@ namespace EvviZo
             this.lbl_none_date.Location = new Point(1, 41);
             this.lbl_none_date.Name = "lbl_none_date";
             this.lbl_none_date.Size = new Size(118, 20);
-            this.lbl_none_date.Text = "なし";
+            this.lbl_none_date.Text = "日付なし";
             this.lbl_none_date.TextAlign = ContentAlignment.MiddleLeft;
             //
             // DropDownSelectDataNonePvnt
@@ -55,15 +60,10 @@ namespace EvviZo
             this.ResumeLayout(false);
         }
 
-        // Load: the pop-up opens at the start position and unrolls downwards; the "set a day" row
-        // names the date the caller edits.
+        // Load: the pop-up opens at the start position and unrolls downwards.
         private void zd(object sender, EventArgs e)
         {
             Location = _startpos;
-            if (_date_name != "")
-            {
-                lbl_setday.Text = _date_name;
-            }
             global::w.e.SetAnimation(this, 40);
         }
 

@@ -8,6 +8,12 @@ namespace EvviZo
 	public partial class FormAccount
 	{
 		// 未会計一覧から選び直したとき、表示中の明細を切り替える
+		// The main window asks before it leaves the account screen for an incoming call's customer: only when nothing is changed.
+		internal bool wb()
+		{
+			return !_isChanged;
+		}
+
 		internal bool Change_On_SelectChanged;
 
 		public FormAccount()

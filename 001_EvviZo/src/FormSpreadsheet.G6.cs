@@ -4,7 +4,7 @@ using System.Windows.Forms;
 namespace EvviZo
 {
 	// Sales spreadsheet screen (mode 8): the designer part for the controls declared in FormSpreadsheet.cs, and the
-	// members MDIParentStart uses (constructor, FormHiding). The other pieces of this class are left out of the build
+	// members MDIParentStart uses (constructor, FormHiding). Most other pieces of this class are left out of the build
 	// for now (EvviZo.csproj, "Files left out"); the enums and FormHidingEventHandler below are their
 	// FormSpreadsheet.6.Designer.cs declarations, the constructor and FormHiding those of FormSpreadsheet.2.cs, and
 	// Dispose that of FormSpreadsheet.Designer.cs: drop these copies when those pieces join.

@@ -258,7 +258,7 @@ namespace EvviZo
 }
 namespace w
 {
-    internal class x
+    internal partial class x
     {
         internal string F;
         internal int aam;

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[745732];
+        private static readonly object trw = new byte[745860];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -28349,6 +28349,26 @@ namespace g
         internal static object gtas()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745700, 32);
+        }
+
+        internal static object g5fa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745732, 32);
+        }
+
+        internal static object g5fb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745764, 32);
+        }
+
+        internal static object g5fc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745796, 32);
+        }
+
+        internal static object g5fd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745828, 32);
         }
     }
 }

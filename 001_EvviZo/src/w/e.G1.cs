@@ -12,9 +12,9 @@ namespace w
 		// worker and model written, the warning file (without ".txt") and the error log.
 		private static int rqj = 25;
 
-		private static string rqk = "";
+		internal static string rqk = "";
 
-		private static string rql = "";
+		internal static string rql = "";
 
 		private static string rqm = Conversions.ToString(global::g.kk.gocg());
 

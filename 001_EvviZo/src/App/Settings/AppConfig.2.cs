@@ -274,7 +274,8 @@ namespace App.Settings
 
         internal static readonly string PD_GRIDPG_PWD = Conversions.ToString(ResourceStrings.bzdy());
 
-        internal static readonly string ph = Conversions.ToString(ResourceStrings.bzdz());
+        // The "yes" value of the karte's flag columns (shown, printed, yes/no choice): its callers compare it with integers.
+        internal static readonly int ph = 1;
 
         internal static readonly string pj = Conversions.ToString(ResourceStrings.bzea());
 

@@ -1,0 +1,11 @@
+namespace w
+{
+    // The pet record (FormConsultHistory.mta): the karte's pieces read its key w under readable names.
+    internal partial class x
+    {
+        internal int Id => w;
+        internal int PetId => w;
+        internal int SystemId => w;
+        internal int seqNo => w;
+    }
+}
