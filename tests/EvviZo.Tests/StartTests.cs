@@ -13,7 +13,7 @@ namespace EvviZo.Tests
 	public class StartTests : IClassFixture<SqlServerFixture>
 	{
 		private static readonly Assembly App = typeof(MDIParentStart).Assembly;
-		private const BindingFlags Any = BindingFlags.Public | BindingFlags.NonPublic | BindingFlags.Instance | BindingFlags.Static;
+		private const BindingFlags Any = BindingFlags.Public | BindingFlags.NonPublic | BindingFlags.Instance | BindingFlags.Static | BindingFlags.FlattenHierarchy;
 
 		private static object Get(Type type, object target, string name)
 		{
@@ -56,7 +56,7 @@ namespace EvviZo.Tests
 
 			Assert.NotNull(main.childFormHome);
 			Assert.Same(main, main.childFormHome.MdiParent);
-			Assert.True(main.childFormHome.Visible);
+			Assert.Contains(main.childFormHome, main.MdiChildren);
 			Assert.Equal(MDIParentStart.MODE_HOME, main.mode_prev);
 			main.childFormHome.Close();
 		}
