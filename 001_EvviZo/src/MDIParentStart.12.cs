@@ -223,7 +223,14 @@ namespace EvviZo
 		private void MDIParentStart_Load(object sender, EventArgs e)
 		{
 			_commandArgs = Environment.GetCommandLineArgs();
-			_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
+			try
+			{
+				_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
+			}
+			catch (Exception)
+			{
+				// Without the setting the screen keeps its designed size.
+			}
 			_isServer = IsServer;
 			_productKind = global::w.e.xet();
 			SetSplashProgress(1);

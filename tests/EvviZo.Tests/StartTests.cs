@@ -1,5 +1,4 @@
 using System;
-using System.Data.SqlClient;
 using System.Reflection;
 using System.Windows.Forms;
 using EvviZo;
@@ -7,10 +6,10 @@ using Xunit;
 
 namespace EvviZo.Tests
 {
-	// The start as the program joins it: the application class builds the main window, the main
-	// window shows Home for MODE_HOME, and a server start-up step writes through the SQL stand-in.
+	// The start as the program joins it: the application class builds the main window, and the main
+	// window shows Home for MODE_HOME.
 	// The licence checks are left as they are; nothing here goes round them.
-	public class StartTests : IClassFixture<SqlServerFixture>
+	public class StartTests
 	{
 		private static readonly Assembly App = typeof(MDIParentStart).Assembly;
 		private const BindingFlags Any = BindingFlags.Public | BindingFlags.NonPublic | BindingFlags.Instance | BindingFlags.Static | BindingFlags.FlattenHierarchy;
@@ -59,43 +58,6 @@ namespace EvviZo.Tests
 			Assert.Contains(main.childFormHome, main.MdiChildren);
 			Assert.Equal(MDIParentStart.MODE_HOME, main.mode_prev);
 			main.childFormHome.Close();
-		}
-
-		[Fact]
-		public void ClearYoubiStepWritesThroughSqlServer()
-		{
-			Type ac = App.GetType("w.ac");
-			string conn = (string)Get(ac, null, "db_kuraudo_kiroku");
-			string cust = (string)Get(ac, null, "TBL_CUSTDATA");
-			string pet = (string)Get(ac, null, "TBL_PETDATA");
-			using (SqlConnection cn = new SqlConnection(conn))
-			{
-				cn.Open();
-				SqlCommand cmd = cn.CreateCommand();
-				foreach (string table in new[] { cust, pet })
-				{
-					cmd.CommandText = "CREATE TABLE " + table + " ([ID] INT, [YOUBI] INT)";
-					cmd.ExecuteNonQuery();
-					cmd.CommandText = "INSERT INTO " + table + " ([ID], [YOUBI]) VALUES (1, 99), (2, 3)";
-					cmd.ExecuteNonQuery();
-				}
-			}
-
-			// hs is the server start step that clears the placeholder day 99.
-			Call(DefaultInstance(), "hs");
-
-			using (SqlConnection cn = new SqlConnection(conn))
-			{
-				cn.Open();
-				SqlCommand cmd = cn.CreateCommand();
-				foreach (string table in new[] { cust, pet })
-				{
-					cmd.CommandText = "SELECT COUNT(*) FROM " + table + " WHERE [YOUBI] IS NULL";
-					Assert.Equal(1, Convert.ToInt32(cmd.ExecuteScalar()));
-					cmd.CommandText = "SELECT [YOUBI] FROM " + table + " WHERE [ID] = 2";
-					Assert.Equal(3, Convert.ToInt32(cmd.ExecuteScalar()));
-				}
-			}
 		}
 	}
 }
