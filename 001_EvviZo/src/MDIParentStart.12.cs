@@ -223,6 +223,8 @@ namespace EvviZo
 		private void MDIParentStart_Load(object sender, EventArgs e)
 		{
 			_commandArgs = Environment.GetCommandLineArgs();
+			// The connection strings come from the Peaks connection call (the server named by the program's setting).
+			AppConst.DatabaseServer = Conversions.ToString(global::g.kk.yex());
 			try
 			{
 				_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));

@@ -3,26 +3,31 @@ Partial Class DialogCustTypeNextReason
 
 
     ''' <summary>
-    ''' 一覧から消えた顧客類別を削除するSQL (IDのリストが空なら空文字)
+    ''' 一覧から消えた顧客類別を削除するSQL (IDのリストが空なら空文字)。値はパラメータで渡す
     ''' </summary>
-    Private Function CreateDeleteForCustType(ByVal ids As List(Of Integer)) As String
-        If ids.Count = 0 Then Return ""
-        Return "DELETE FROM " & ad.MST_CUSTTYPE & " WHERE " & My.Resources.ap.cnd & " IN (" & String.Join(",", ids) & ");"
+    Private Function CreateDeleteForCustType(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        Return W.W.DeleteByIdsSql(cmd, ad.MST_CUSTTYPE, My.Resources.ap.cnd, ids)
     End Function
 
     ''' <summary>
     ''' 一覧に残った顧客類別を今の値で更新するSQL
     ''' </summary>
-    Private Function CreateUpdateForCustType(ByVal ids As List(Of Integer)) As String
+    Private Function CreateUpdateForCustType(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        cmd.Parameters.Clear()
         Dim sb As New Text.StringBuilder()
-        For Each id As Integer In ids
-            Dim row As DataRow = ms_custtype.Select(String.Concat(My.Resources.ap.jyg, id))(0)
+        For i As Integer = 0 To ids.Count - 1
+            Dim row As DataRow = ms_custtype.Select(String.Concat(My.Resources.ap.jyg, ids(i)))(0)
             sb.Append("UPDATE " & ad.MST_CUSTTYPE & " SET ")
-            sb.Append(My.Resources.ap.cne & " = N'" & CType(row.Item(My.Resources.ap.cne), String).Replace("'", "''") & "'")
-            sb.Append(", " & My.Resources.ap.cnf & " = " & If(CType(row.Item(My.Resources.ap.cnf), Boolean), 1, 0))
-            sb.Append(", " & My.Resources.ap.cmw & " = " & CType(row.Item(My.Resources.ap.cmw), Integer))
-            sb.Append(", " & My.Resources.ap.cng & " = " & CType(row.Item(My.Resources.ap.cng), Integer))
-            sb.Append(" WHERE " & My.Resources.ap.cnd & " = " & id & ";")
+            sb.Append(My.Resources.ap.cne & " = @name" & i)
+            sb.Append(", " & My.Resources.ap.cnf & " = @border" & i)
+            sb.Append(", " & My.Resources.ap.cmw & " = @color" & i)
+            sb.Append(", " & My.Resources.ap.cng & " = @sort" & i)
+            sb.Append(" WHERE " & My.Resources.ap.cnd & " = @id" & i & ";")
+            cmd.Parameters.AddWithValue("@name" & i, CType(row.Item(My.Resources.ap.cne), String))
+            cmd.Parameters.AddWithValue("@border" & i, If(CType(row.Item(My.Resources.ap.cnf), Boolean), 1, 0))
+            cmd.Parameters.AddWithValue("@color" & i, CType(row.Item(My.Resources.ap.cmw), Integer))
+            cmd.Parameters.AddWithValue("@sort" & i, CType(row.Item(My.Resources.ap.cng), Integer))
+            cmd.Parameters.AddWithValue("@id" & i, ids(i))
         Next
         Return sb.ToString
     End Function
@@ -30,22 +35,25 @@ Partial Class DialogCustTypeNextReason
     ''' <summary>
     ''' 一覧から消えた次回理由を削除するSQL (IDのリストが空なら空文字)
     ''' </summary>
-    Private Function CreateDeleteForNextReason(ByVal ids As List(Of Integer)) As String
-        If ids.Count = 0 Then Return ""
-        Return "DELETE FROM " & ad.MST_NEXT_REASON & " WHERE " & My.Resources.ap.cmn & " IN (" & String.Join(",", ids) & ");"
+    Private Function CreateDeleteForNextReason(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        Return W.W.DeleteByIdsSql(cmd, ad.MST_NEXT_REASON, My.Resources.ap.cmn, ids)
     End Function
 
     ''' <summary>
     ''' 一覧に残った次回理由を今の値で更新するSQL
     ''' </summary>
-    Private Function CreateUpdateForNextReason(ByVal ids As List(Of Integer)) As String
+    Private Function CreateUpdateForNextReason(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        cmd.Parameters.Clear()
         Dim sb As New Text.StringBuilder()
-        For Each id As Integer In ids
-            Dim row As DataRow = ms_next_reason.Select(String.Concat(My.Resources.ap.jxx, id))(0)
+        For i As Integer = 0 To ids.Count - 1
+            Dim row As DataRow = ms_next_reason.Select(String.Concat(My.Resources.ap.jxx, ids(i)))(0)
             sb.Append("UPDATE " & ad.MST_NEXT_REASON & " SET ")
-            sb.Append(My.Resources.ap.cmo & " = N'" & CType(row.Item(My.Resources.ap.cmo), String).Replace("'", "''") & "'")
-            sb.Append(", " & My.Resources.ap.cmp & " = " & CType(row.Item(My.Resources.ap.cmp), Integer))
-            sb.Append(" WHERE " & My.Resources.ap.cmn & " = " & id & ";")
+            sb.Append(My.Resources.ap.cmo & " = @name" & i)
+            sb.Append(", " & My.Resources.ap.cmp & " = @sort" & i)
+            sb.Append(" WHERE " & My.Resources.ap.cmn & " = @id" & i & ";")
+            cmd.Parameters.AddWithValue("@name" & i, CType(row.Item(My.Resources.ap.cmo), String))
+            cmd.Parameters.AddWithValue("@sort" & i, CType(row.Item(My.Resources.ap.cmp), Integer))
+            cmd.Parameters.AddWithValue("@id" & i, ids(i))
         Next
         Return sb.ToString
     End Function

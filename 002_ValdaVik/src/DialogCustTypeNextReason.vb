@@ -673,7 +673,7 @@ Public Class DialogCustTypeNextReason
             sqlCommand.Transaction = conn.BeginTransaction()
             Try
                 '削除された顧客類別を反映する
-                sqlCommand.CommandText = Me.CreateDeleteForCustType(delete_custtype_ids)
+                sqlCommand.CommandText = Me.CreateDeleteForCustType(sqlCommand, delete_custtype_ids)
                 ' An empty string means nothing to apply. ExecuteNonQuery on an empty CommandText
                 ' throws, which would roll back the whole save.
                 If CType(sqlCommand.CommandText, String) <> "" Then
@@ -681,7 +681,7 @@ Public Class DialogCustTypeNextReason
                 End If
 
                 '更新された顧客類別を反映する
-                sqlCommand.CommandText = Me.CreateUpdateForCustType(update_custtype_ids)
+                sqlCommand.CommandText = Me.CreateUpdateForCustType(sqlCommand, update_custtype_ids)
                 If CType(sqlCommand.CommandText, String) <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
@@ -693,13 +693,13 @@ Public Class DialogCustTypeNextReason
                 End If
 
                 '削除された次回理由を反映する
-                sqlCommand.CommandText = Me.CreateDeleteForNextReason(delete_next_reason_ids)
+                sqlCommand.CommandText = Me.CreateDeleteForNextReason(sqlCommand, delete_next_reason_ids)
                 If CType(sqlCommand.CommandText, String) <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
 
                 '更新された次回理由を反映する
-                sqlCommand.CommandText = Me.CreateUpdateForNextReason(update_next_reason_ids)
+                sqlCommand.CommandText = Me.CreateUpdateForNextReason(sqlCommand, update_next_reason_ids)
                 If CType(sqlCommand.CommandText, String) <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If

@@ -98,26 +98,31 @@ Partial Class FormVetStaff
     End Class
 
     ''' <summary>
-    ''' 一覧から消えた獣医を削除するSQL (IDのリストが空なら空文字)
+    ''' 一覧から消えた獣医を削除するSQL (IDのリストが空なら空文字)。値はパラメータで渡す
     ''' </summary>
-    Private Function delete_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
-        If ids.Count = 0 Then Return ""
-        Return "DELETE FROM " & ad.MST_VET & " WHERE " & ripSRC.vet_id & " IN (" & String.Join(",", ids) & ");"
+    Private Function delete_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        Return W.W.DeleteByIdsSql(cmd, ad.MST_VET, ripSRC.vet_id, ids)
     End Function
 
     ''' <summary>
     ''' 一覧に残った獣医を今の値で更新するSQL
     ''' </summary>
-    Private Function insert_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
+    Private Function insert_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        cmd.Parameters.Clear()
         Dim sb As New System.Text.StringBuilder()
-        For Each id As Integer In ids
-            Dim dr As DataRow = dt_vet.Select(ripSRC.vet_id + "=" + CStr(id))(0)
+        For i As Integer = 0 To ids.Count - 1
+            Dim dr As DataRow = dt_vet.Select(ripSRC.vet_id + "=" + CStr(ids(i)))(0)
             sb.Append("UPDATE " + ad.MST_VET + " SET ")
-            sb.Append(ripSRC.vet_name_eng + " = N'" + CStr(dr(ripSRC.vet_name_eng)).Replace("'", "''") + "'")
-            sb.Append("," + ripSRC.vet_name_kana + " = N'" + CStr(dr(ripSRC.vet_name_kana)).Replace("'", "''") + "'")
-            sb.Append("," + ripSRC.vet_owner_name + " = N'" + CStr(dr(ripSRC.vet_owner_name)).Replace("'", "''") + "'")
-            sb.Append("," + ripSRC.vet_sort + " = " + CStr(CInt(dr(ripSRC.vet_sort))))
-            sb.Append(" WHERE " + ripSRC.vet_id + " = " + CStr(id) + "; ")
+            sb.Append(ripSRC.vet_name_eng + " = @eng" & i)
+            sb.Append("," + ripSRC.vet_name_kana + " = @kana" & i)
+            sb.Append("," + ripSRC.vet_owner_name + " = @owner" & i)
+            sb.Append("," + ripSRC.vet_sort + " = @sort" & i)
+            sb.Append(" WHERE " + ripSRC.vet_id + " = @id" & i & "; ")
+            cmd.Parameters.AddWithValue("@eng" & i, CStr(dr(ripSRC.vet_name_eng)))
+            cmd.Parameters.AddWithValue("@kana" & i, CStr(dr(ripSRC.vet_name_kana)))
+            cmd.Parameters.AddWithValue("@owner" & i, CStr(dr(ripSRC.vet_owner_name)))
+            cmd.Parameters.AddWithValue("@sort" & i, CInt(dr(ripSRC.vet_sort)))
+            cmd.Parameters.AddWithValue("@id" & i, ids(i))
         Next
         Return sb.ToString()
     End Function
@@ -125,23 +130,27 @@ Partial Class FormVetStaff
     ''' <summary>
     ''' 一覧から消えたスタッフを削除するSQL (IDのリストが空なら空文字)
     ''' </summary>
-    Private Function staff_delete_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
-        If ids.Count = 0 Then Return ""
-        Return "DELETE FROM " & ad.MST_STAFF & " WHERE " & ripSRC.staff_id & " IN (" & String.Join(",", ids) & ");"
+    Private Function staff_delete_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        Return W.W.DeleteByIdsSql(cmd, ad.MST_STAFF, ripSRC.staff_id, ids)
     End Function
 
     ''' <summary>
     ''' 一覧に残ったスタッフを今の値で更新するSQL
     ''' </summary>
-    Private Function staff_insert_some_vetContStaffCont(ByVal ids As List(Of Integer)) As String
+    Private Function staff_insert_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
+        cmd.Parameters.Clear()
         Dim sb As New System.Text.StringBuilder()
-        For Each id As Integer In ids
-            Dim dr As DataRow = dt_staff.Select(ripSRC.staff_id + "=" + CStr(id))(0)
+        For i As Integer = 0 To ids.Count - 1
+            Dim dr As DataRow = dt_staff.Select(ripSRC.staff_id + "=" + CStr(ids(i)))(0)
             sb.Append("UPDATE " + ad.MST_STAFF + " SET ")
-            sb.Append(ripSRC.staff_name_kana + " = N'" + CStr(dr(ripSRC.staff_name_kana)).Replace("'", "''") + "'")
-            sb.Append("," + ripSRC.staff_tel_no + " = N'" + CStr(dr(ripSRC.staff_tel_no)).Replace("'", "''") + "'")
-            sb.Append("," + ripSRC.sort + " = " + CStr(CInt(dr(ripSRC.sort))))
-            sb.Append(" WHERE " + ripSRC.staff_id + " = " + CStr(id) + "; ")
+            sb.Append(ripSRC.staff_name_kana + " = @kana" & i)
+            sb.Append("," + ripSRC.staff_tel_no + " = @tel" & i)
+            sb.Append("," + ripSRC.sort + " = @sort" & i)
+            sb.Append(" WHERE " + ripSRC.staff_id + " = @id" & i & "; ")
+            cmd.Parameters.AddWithValue("@kana" & i, CStr(dr(ripSRC.staff_name_kana)))
+            cmd.Parameters.AddWithValue("@tel" & i, CStr(dr(ripSRC.staff_tel_no)))
+            cmd.Parameters.AddWithValue("@sort" & i, CInt(dr(ripSRC.sort)))
+            cmd.Parameters.AddWithValue("@id" & i, ids(i))
         Next
         Return sb.ToString()
     End Function

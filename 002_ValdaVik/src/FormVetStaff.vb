@@ -514,7 +514,7 @@ Public Class FormVetStaff
             sc.Transaction = db.BeginTransaction()
             Try
                 'vet削除
-                sc.CommandText = delete_some_vetContStaffCont(vet_AfterBolder_id_list_no)
+                sc.CommandText = delete_some_vetContStaffCont(sc, vet_AfterBolder_id_list_no)
                 ' A builder returns an empty string when it has nothing to write; newOrAdd does
                 ' this for no rows. ExecuteNonQuery throws on an empty CommandText, so that step
                 ' is skipped.
@@ -522,7 +522,7 @@ Public Class FormVetStaff
                     sc.ExecuteNonQuery()
                 End If
                 'vet登録
-                sc.CommandText = insert_some_vetContStaffCont(vet_AfterBolder_id_list_em)
+                sc.CommandText = insert_some_vetContStaffCont(sc, vet_AfterBolder_id_list_em)
                 If sc.CommandText <> "" Then
                     sc.ExecuteNonQuery()
                 End If
@@ -533,12 +533,12 @@ Public Class FormVetStaff
                 End If
 
                 'staff削除
-                sc.CommandText = staff_delete_some_vetContStaffCont(staff_AfterBolder_id_list_no)
+                sc.CommandText = staff_delete_some_vetContStaffCont(sc, staff_AfterBolder_id_list_no)
                 If sc.CommandText <> "" Then
                     sc.ExecuteNonQuery()
                 End If
                 'staff登録
-                sc.CommandText = staff_insert_some_vetContStaffCont(staff_AfterBolder_id_list_em)
+                sc.CommandText = staff_insert_some_vetContStaffCont(sc, staff_AfterBolder_id_list_em)
                 If sc.CommandText <> "" Then
                     sc.ExecuteNonQuery()
                 End If

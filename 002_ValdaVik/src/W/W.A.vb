@@ -155,5 +155,19 @@ Namespace Global.W
             ati(tblname)
         End Sub
 
+        ''' <summary>
+        ''' 一覧から消えた行を削除するSQL: DELETE FROM 表 WHERE 列 IN (@del0, @del1 ...)。IDのリストが空なら空文字
+        ''' </summary>
+        Public Shared Function DeleteByIdsSql(cmd As SqlClient.SqlCommand, table As String, idColumn As String, ids As List(Of Integer)) As String
+            cmd.Parameters.Clear()
+            If ids.Count = 0 Then Return ""
+            Dim names As New List(Of String)
+            For i As Integer = 0 To ids.Count - 1
+                names.Add("@del" & i)
+                cmd.Parameters.AddWithValue("@del" & i, ids(i))
+            Next
+            Return "DELETE FROM " & table & " WHERE " & idColumn & " IN (" & String.Join(",", names) & ");"
+        End Function
+
     End Class
 End Namespace
