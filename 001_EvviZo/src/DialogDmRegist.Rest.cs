@@ -48,7 +48,8 @@ namespace EvviZo
             {
                 con.Open();
                 SqlCommand command = con.CreateCommand();
-                command.CommandText = "DELETE FROM " + global::w.ac.TBL_DM + " WHERE " + (string)global::g.kk.ajnz() + Conversions.ToString((int)type);
+                command.CommandText = "DELETE FROM " + global::w.ac.TBL_DM + " WHERE " + (string)global::g.kk.ajnz() + "@type";
+                command.Parameters.AddWithValue("@type", (int)type);
                 command.ExecuteNonQuery();
             }
             this.DialogResult = DialogResult.OK;

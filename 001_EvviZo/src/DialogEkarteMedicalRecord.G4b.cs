@@ -596,8 +596,9 @@ namespace EvviZo
 			System.Data.DataTable dt = new System.Data.DataTable();
 			try
 			{
-				using (SqlDataAdapter da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_MEDICAL_TERM + (string)global::g.kk.ypz() + Conversions.ToString(pet_id), global::w.ac.Q))
+				using (SqlDataAdapter da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_MEDICAL_TERM + (string)global::g.kk.ypz() + "@pet_id", global::w.ac.Q))
 				{
+					da.SelectCommand.Parameters.AddWithValue("@pet_id", pet_id);
 					da.Fill(dt);
 				}
 			}

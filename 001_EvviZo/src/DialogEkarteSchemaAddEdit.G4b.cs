@@ -1128,8 +1128,9 @@ namespace EvviZo
 			DataTable p_table = new DataTable();
 			try
 			{
-				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where pet_id = " + Conversions.ToString(__Pet_id) + " and del_flg = 0", global::w.ac.tsd))
+				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where pet_id = @pet_id and del_flg = 0", global::w.ac.tsd))
 				{
+					p_adapter.SelectCommand.Parameters.AddWithValue("@pet_id", __Pet_id);
 					p_adapter.Fill(p_table);
 				}
 			}

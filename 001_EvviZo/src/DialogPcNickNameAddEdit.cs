@@ -56,21 +56,21 @@ namespace EvviZo
 				lbl_warn.Visible = true;
 				return;
 			}
-			string mac = _mac_addr.Replace("'", "''");
-			string nick = nickname.Replace("'", "''");
 			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
 			{
 				connection.Open();
 				SqlCommand command = connection.CreateCommand();
-				command.CommandText = (string)global::g.kk.yxz() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.aboh() + mac + (string)global::g.kk.aapp();
+				command.Parameters.AddWithValue("@mac", _mac_addr);
+				command.Parameters.AddWithValue("@nick", nickname);
+				command.CommandText = (string)global::g.kk.yxz() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.aboh() + "@mac" + (string)global::g.kk.aapp();
 				if (Conversions.ToInteger(command.ExecuteScalar()) > 0)
 				{
-					command.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.advu() + nick + (string)global::g.kk.advv() + mac + (string)global::g.kk.aapp();
+					command.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.advu() + "@nick" + (string)global::g.kk.advv() + "@mac" + (string)global::g.kk.aapp();
 				}
 				else
 				{
-					command.CommandText = (string)global::g.kk.yyl() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.advw() + nick + (string)global::g.kk.aapp()
-						+ (string)global::g.kk.zej() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.advx() + mac + (string)global::g.kk.abre() + nick + (string)global::g.kk.abrf();
+					command.CommandText = (string)global::g.kk.yyl() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.advw() + "@nick" + (string)global::g.kk.aapp()
+						+ (string)global::g.kk.zej() + global::w.ac.TBL_PCNICKNAME + (string)global::g.kk.advx() + "@mac" + (string)global::g.kk.abre() + "@nick" + (string)global::g.kk.abrf();
 				}
 				command.ExecuteNonQuery();
 			}

@@ -2120,8 +2120,9 @@ namespace EvviZo
 			nrh = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + Conversions.ToString(nqt.w) + (string)global::g.kk.yqa(), global::w.ac.Q))
+				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + "@cust_id" + (string)global::g.kk.yqa(), global::w.ac.Q))
 				{
+					adapter.SelectCommand.Parameters.AddWithValue("@cust_id", nqt.w);
 					adapter.Fill(nrh);
 				}
 			}

@@ -807,7 +807,7 @@ namespace EvviZo
 				com.Transaction = con.BeginTransaction();
 				try {
 					string now = DateAndTime.Now.ToString((string)global::g.kk.zfl());
-					com.CommandText = global::w.e.xhe(cust_no, cust_name_family, cust_name_first, now);
+					com.CommandText = global::w.e.xhe(com, cust_no, cust_name_family, cust_name_first, now);
 					com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 					int customer_id = Conversions.ToInteger(com.ExecuteScalar());
 
@@ -840,7 +840,7 @@ namespace EvviZo
 						AddedKarteNoList_at_AddButton.Add(karte_no);
 					}
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
-						com.CommandText = global::w.e.a(customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.e.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();
@@ -959,7 +959,7 @@ namespace EvviZo
 					List<string> karteNos = GetNextKarteNoList(customer_id, pet_name_list.Count);
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
 						string karte_no = karteNos[idx];
-						com.CommandText = global::w.e.a(customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.e.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();

@@ -220,7 +220,7 @@ Partial Public Class DialogPvntPrtStyle
                         .ExecuteNonQuery()
 
                         'Mst_Prt_Pos更新
-                        .CommandText = SQL.Update(ConstDB.MST_PRT_POS, {CStr(updown_x.Value) + "," + CStr(updown_y.Value)}, PRT_POS_Element.sLocations)
+                        .CommandText = SQL.Update(.Parameters, ConstDB.MST_PRT_POS, {CStr(updown_x.Value) + "," + CStr(updown_y.Value)}, PRT_POS_Element.sLocations)
                         .ExecuteNonQuery()
 
                         .Transaction.Commit()

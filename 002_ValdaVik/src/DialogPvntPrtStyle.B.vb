@@ -94,13 +94,15 @@ Partial Class DialogPvntPrtStyle
         End Function
 
         ''' <summary>
-        ''' 全行の列に値を入れるUPDATE文 (値の ' は '' にする)
+        ''' 全行の列に値を入れるUPDATE文 (値はパラメータで渡す)
         ''' </summary>
-        Friend Shared Function Update(strTable As String, values As String(), ParamArray columns As String()) As String
+        Friend Shared Function Update(params As SqlClient.SqlParameterCollection, strTable As String, values As String(), ParamArray columns As String()) As String
             Dim sb As New System.Text.StringBuilder(Update(strTable))
+            params.Clear()
             For n As Integer = 0 To columns.Length - 1
                 If n > 0 Then sb.Append(", ")
-                sb.Append(columns(n) & " = '" & values(n).Replace("'", "''") & "'")
+                sb.Append(columns(n) & " = @v" & n)
+                params.AddWithValue("@v" & n, values(n))
             Next
             Return sb.ToString()
         End Function

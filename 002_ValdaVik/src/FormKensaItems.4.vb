@@ -174,18 +174,18 @@ Partial Public Class FormKensaItems
             ' them also undoes the ones already executed.
             sqlCommand.Transaction = sqlConnect.BeginTransaction()
             Try
-                sqlCommand.CommandText = axd(notSelectedCodes)
+                sqlCommand.CommandText = axd(sqlCommand, notSelectedCodes)
                 ' An empty string means there is nothing to run. ExecuteNonQuery throws
                 ' InvalidOperationException on empty CommandText, so the call is skipped
                 ' instead.
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
-                sqlCommand.CommandText = axe(selectedCodes)
+                sqlCommand.CommandText = axe(sqlCommand, selectedCodes)
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
-                sqlCommand.CommandText = axd(awv.Select(ColumnName.ITEM_ID))
+                sqlCommand.CommandText = axd(sqlCommand, awv.Select(ColumnName.ITEM_ID))
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If

@@ -93,18 +93,21 @@ Partial Public Class FormKensaItems
     ''' <summary>
     ''' 検査項目の使用を解除する SQL
     ''' </summary>
-    Private Function axd(ByVal codes As List(Of Integer)) As String
-        Return CodesSql(codes, 0)
+    Private Function axd(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer)) As String
+        Return CodesSql(cmd, codes, 0)
     End Function
 
     ''' <summary>
     ''' 選択された検査項目の表示順を更新する SQL
     ''' </summary>
-    Private Function axd(ByVal rows As DataRow()) As String
+    Private Function axd(ByVal cmd As SqlCommand, ByVal rows As DataRow()) As String
+        cmd.Parameters.Clear()
         Dim sql As New System.Text.StringBuilder
-        For Each row As DataRow In rows
-            sql.Append("UPDATE " & TableName.MST_BLOOD_EXAM_ITEM & " SET " & ColumnName.ITEM_ORDER & " = " & CInt(row(ColumnName.ITEM_ORDER)) &
-                       " WHERE " & ColumnName.CODE & " = " & CInt(row(ColumnName.CODE)) & vbCrLf)
+        For i As Integer = 0 To rows.Length - 1
+            sql.Append("UPDATE " & TableName.MST_BLOOD_EXAM_ITEM & " SET " & ColumnName.ITEM_ORDER & " = @order" & i &
+                       " WHERE " & ColumnName.CODE & " = @code" & i & vbCrLf)
+            cmd.Parameters.AddWithValue("@order" & i, CInt(rows(i)(ColumnName.ITEM_ORDER)))
+            cmd.Parameters.AddWithValue("@code" & i, CInt(rows(i)(ColumnName.CODE)))
         Next
         Return sql.ToString()
     End Function
@@ -112,16 +115,23 @@ Partial Public Class FormKensaItems
     ''' <summary>
     ''' 検査項目を使用にする SQL
     ''' </summary>
-    Private Function axe(ByVal codes As List(Of Integer)) As String
-        Return CodesSql(codes, 1)
+    Private Function axe(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer)) As String
+        Return CodesSql(cmd, codes, 1)
     End Function
 
-    Private Shared Function CodesSql(ByVal codes As List(Of Integer), ByVal is_use As Integer) As String
+    Private Shared Function CodesSql(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer), ByVal is_use As Integer) As String
+        cmd.Parameters.Clear()
         If codes.Count = 0 Then
             Return ""
         End If
-        Return "UPDATE " & TableName.MST_BLOOD_EXAM_ITEM & " SET " & ColumnName.IS_USE & " = " & is_use &
-               " WHERE " & ColumnName.CODE & " IN (" & String.Join(",", codes) & ")"
+        Dim names As New List(Of String)
+        For i As Integer = 0 To codes.Count - 1
+            names.Add("@code" & i)
+            cmd.Parameters.AddWithValue("@code" & i, codes(i))
+        Next
+        cmd.Parameters.AddWithValue("@is_use", is_use)
+        Return "UPDATE " & TableName.MST_BLOOD_EXAM_ITEM & " SET " & ColumnName.IS_USE & " = @is_use" &
+               " WHERE " & ColumnName.CODE & " IN (" & String.Join(",", names) & ")"
     End Function
 
     ' 共通処理 (W.W)

@@ -97,10 +97,15 @@ Partial Public Class FormMain
 
         ' The same update as the second and third fixes in UpdateMstBloodExamItem.
         cm.CommandText = Global.W.ap.bgc() & Global.W.ad.MST_BLOOD_EXAM_ITEM_MASTER & Global.W.ap.een() & _
-                         PrintSeqNo & Global.W.ap.eeh() & _
-                         ExamID & Global.W.ap.eei() & _
-                         isSend & Global.W.ap.edw() & _
-                         DiagnosisExamNameID & Global.W.ap.dmc()
+                         "@seq" & Global.W.ap.eeh() & _
+                         "@exam" & Global.W.ap.eei() & _
+                         "@send" & Global.W.ap.edw() & _
+                         "@diag" & Global.W.ap.dmc()
+        cm.Parameters.Clear()
+        cm.Parameters.AddWithValue("@seq", PrintSeqNo)
+        cm.Parameters.AddWithValue("@exam", ExamID)
+        cm.Parameters.AddWithValue("@send", isSend)
+        cm.Parameters.AddWithValue("@diag", DiagnosisExamNameID)
         cm.ExecuteNonQuery()
 
     End Sub

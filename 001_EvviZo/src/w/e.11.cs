@@ -421,7 +421,8 @@ namespace w
 			{
 				connection.Open();
 				System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
-				command.CommandText = (string)kk.yyl() + ac.TBL_SPEC_LOCK + (string)kk.yxq() + Conversions.ToString(id);
+				command.CommandText = (string)kk.yyl() + ac.TBL_SPEC_LOCK + (string)kk.yxq() + "@id";
+				command.Parameters.AddWithValue("@id", id);
 				command.ExecuteNonQuery();
 			}
 		}
