@@ -1,6 +1,6 @@
 /*
  * Stand-in for Peaks.Link64.dll (the maker's native library), written from its one caller,
- * ValdaVik W/ClsConst.vb:
+ * ValdaVik W/ClsConst.vb (EvviZo App/Settings/AppConfig.cs calls it the same way, as a):
  *
  *   getStr3(buffer As StringBuilder, source As StringBuilder, length As Integer, mode As Integer)
  *
