@@ -7,7 +7,8 @@ CREATE TABLE MST_SYSTEM (
     flg_product bit,
     product_code1 nvarchar(200) COLLATE NOCASE,
     product_code2 nvarchar(200) COLLATE NOCASE,
-    etc_option nvarchar(4000) COLLATE NOCASE
+    etc_option nvarchar(4000) COLLATE NOCASE,
+    com_val nvarchar(50) COLLATE NOCASE
 );
 
 -- 予約ラベルマスタ (DialogReserveLabel)
@@ -54,4 +55,223 @@ CREATE TABLE MST_PW (
 CREATE TABLE MST_ND (
     GOKI_ID nvarchar(10) COLLATE NOCASE,
     ZG_CHANGETEIIN int
+);
+
+-- 医院情報マスタ (FormClinicData, W.M.GetClinicData)
+CREATE TABLE MST_CLINIC (
+    id int,
+    clinic_name nvarchar(100) COLLATE NOCASE,
+    clinic_director nvarchar(50) COLLATE NOCASE,
+    clinic_job_title nvarchar(50) COLLATE NOCASE,
+    clinic_nickname nvarchar(50) COLLATE NOCASE,
+    postcode nvarchar(10) COLLATE NOCASE,
+    clinic_addr nvarchar(200) COLLATE NOCASE,
+    clinic_tel nvarchar(20) COLLATE NOCASE,
+    clinic_fax nvarchar(20) COLLATE NOCASE,
+    bank_name nvarchar(100) COLLATE NOCASE,
+    bank_account_no nvarchar(50) COLLATE NOCASE,
+    bank_account_name nvarchar(100) COLLATE NOCASE,
+    clinic_contact_info nvarchar(400) COLLATE NOCASE,
+    logo_variable bit,
+    h1_font_size int,
+    h1_bold bit,
+    display_subtitle bit,
+    h2_text nvarchar(100) COLLATE NOCASE,
+    logo_width int,
+    logo_height int,
+    logo varbinary(max),
+    logo_img_type nvarchar(10) COLLATE NOCASE,
+    use_custom_home bit,
+    img varbinary(max),
+    tax_rate nvarchar(10) COLLATE NOCASE,
+    inp_tax_frc int,
+    shouhi_addition int,
+    shouhi_hasu_cls int,
+    shouhi_kasanhou int,
+    kagen_housiki int,
+    master_tax_type int,
+    genpon_kazei int,
+    extra_cls int
+);
+
+-- ロゴマスタ (FormClinicData)
+CREATE TABLE MST_LOGO (
+    clinic_name_id int,
+    width int,
+    height int,
+    logo_img nvarchar(260) COLLATE NOCASE
+);
+
+-- 死亡・紛失表示マスタ (DialogEtcDeadDisp)
+CREATE TABLE MST_DEAD_LOST (
+    dead nvarchar(20) COLLATE NOCASE,
+    lost nvarchar(20) COLLATE NOCASE,
+    adopt nvarchar(20) COLLATE NOCASE
+);
+
+-- 汎用マスタ (DialogEtcEra, DialogReserveDates)
+CREATE TABLE MST_GENERAL (
+    INTEGER_NO nvarchar(50) COLLATE NOCASE,
+    SYS_INT int,
+    NAME nvarchar(100) COLLATE NOCASE,
+    FLAG int,
+    NUM_1 nvarchar(50) COLLATE NOCASE
+);
+
+-- 検査年齢区分 (DialogKensaAgeType)
+CREATE TABLE MST_BLOOD_EXAM_GENERAL (
+    YEARS_PUPPY_KITTY int,
+    YEARS_GERIATRIC int
+);
+
+-- 検査担当者マスタ (DialogKensaUser)
+CREATE TABLE MST_BLOOD_EXAM_USER (
+    no int,
+    name1 nvarchar(50) COLLATE NOCASE,
+    kind1 nvarchar(50) COLLATE NOCASE,
+    is_use bit
+);
+
+-- 検査評価・所見マスタ (FormBloodEval)
+CREATE TABLE MST_BLOOD_EXAM_EVAL (
+    LINENUM int
+);
+
+CREATE TABLE MST_BLOOD_EXAM_FINDING (
+    LINENUM int
+);
+
+-- ワクチンマスタ (DialogPvntVaccine, DialogPvntVaccineAddEdit)
+CREATE TABLE MST_PVNT_VACCINE (
+    vaccine_id INTEGER PRIMARY KEY,
+    vaccine_name nvarchar(100) COLLATE NOCASE,
+    period int,
+    use_flg bit,
+    period_unit nvarchar(10) COLLATE NOCASE,
+    remarks nvarchar(400) COLLATE NOCASE,
+    vactype int,
+    sort_no int,
+    ryokin_no bigint
+);
+
+-- 予防の印刷様式・印字位置 (DialogPvntPrtStyle)
+CREATE TABLE MST_PRT_SETTING (
+    vac_style nvarchar(10) COLLATE NOCASE,
+    filaria_style nvarchar(10) COLLATE NOCASE,
+    fila_kensa_style nvarchar(10) COLLATE NOCASE,
+    kyoken_style nvarchar(10) COLLATE NOCASE,
+    neko_kensa_style nvarchar(10) COLLATE NOCASE,
+    kyoken_postpone_style nvarchar(10) COLLATE NOCASE
+);
+
+CREATE TABLE MST_PRT_POS (
+    sLocations nvarchar(4000) COLLATE NOCASE
+);
+
+-- 毛色マスタ (DialogPetHairColorAddEdit)
+CREATE TABLE MST_PET_HAIR_COLOR (
+    hair_color_id int,
+    pet_kind_id int,
+    hair_color_name nvarchar(50) COLLATE NOCASE,
+    disp_order int
+);
+
+-- 保険会社・保険プラン (DialogIns, DialogInsEdit, DialogInsPlan)
+CREATE TABLE MST_INS (
+    code nvarchar(20) COLLATE NOCASE,
+    attending nvarchar(50) COLLATE NOCASE,
+    url nvarchar(400) COLLATE NOCASE,
+    addr nvarchar(200) COLLATE NOCASE,
+    subject nvarchar(200) COLLATE NOCASE,
+    body nvarchar(4000) COLLATE NOCASE,
+    sig bit,
+    is_use_insurance bit,
+    is_use_web bit
+);
+
+CREATE TABLE MST_INS_PLAN (
+    Ins_No int,
+    Ins_Plan_Name nvarchar(100) COLLATE NOCASE,
+    Limit_Visit int,
+    Limit_Hosp int,
+    Limit_Op int,
+    Limit_Day int,
+    Limit_Total int,
+    Reimbu_Rate int,
+    Mutual_Type int
+);
+
+-- 会計設定 (DialogSpecEtcCreditCard, DialogSpecEtcLog, DialogSpecEtcPoint, W.M.GetTaxType, W.W の列追加)
+CREATE TABLE MST_SPEC_ACCNT_SETTING (
+    id int,
+    tax_type int,
+    use_creditcard_info bit,
+    PE_MULTI_USE_FLG bit,
+    point_use bit,
+    spec_accnt_new1 int NOT NULL DEFAULT 0,
+    spec_accnt_new2 int NOT NULL DEFAULT 0
+);
+
+-- クレジットカードマスタ (DialogSpecEtcCreditCard)
+CREATE TABLE MST_CREDITCARD (
+    credit_card_id INTEGER PRIMARY KEY,
+    credit_card_name nvarchar(50) COLLATE NOCASE,
+    is_visible bit,
+    seq int
+);
+
+-- 明細書の発行元 (DialogSpecPrtSpecCo)
+CREATE TABLE MST_SPEC_ACCNT_PRT_SPEC_CO (
+    nspecco_no INTEGER PRIMARY KEY,
+    spec_co_name nvarchar(100) COLLATE NOCASE,
+    bizr_no nvarchar(20) COLLATE NOCASE,
+    disp_no int
+);
+
+-- 診断名の分類・診断名 (DialogSpecDiagList)
+CREATE TABLE MST_DIAG_CAT_GENERAL (
+    category_no int,
+    category_name nvarchar(100) COLLATE NOCASE,
+    sort_no int
+);
+
+CREATE TABLE MST_DIAG_NAME_GENERAL (
+    code INTEGER PRIMARY KEY,
+    category_no int,
+    disp_name nvarchar(200) COLLATE NOCASE,
+    sort_no int
+);
+
+CREATE TABLE MST_DIAG_CAT_ANICOM (
+    category_no int,
+    category_name nvarchar(100) COLLATE NOCASE,
+    sort_no int,
+    anicom_category_no int
+);
+
+CREATE TABLE MST_DIAG_NAME_ANICOM (
+    code INTEGER PRIMARY KEY,
+    category_no int,
+    disp_name nvarchar(200) COLLATE NOCASE,
+    sort_no int
+);
+
+-- 関係者 (FormFriend)
+CREATE TABLE TBL_FRIEND (
+    no INTEGER PRIMARY KEY,
+    name1 nvarchar(100) COLLATE NOCASE,
+    yakuwari nvarchar(100) COLLATE NOCASE,
+    jika1 nvarchar(20) COLLATE NOCASE,
+    jika2 nvarchar(20) COLLATE NOCASE,
+    rev nvarchar(100) COLLATE NOCASE,
+    email1 nvarchar(200) COLLATE NOCASE,
+    email2 nvarchar(200) COLLATE NOCASE,
+    team nvarchar(100) COLLATE NOCASE,
+    tel nvarchar(20) COLLATE NOCASE,
+    tel_naisen nvarchar(20) COLLATE NOCASE
+);
+
+-- 明細書ロック (DialogRyokinUpdateCheck)
+CREATE TABLE TBL_SPEC_LOCK (
+    SIYOSYO_NICKNAME nvarchar(50) COLLATE NOCASE
 );
