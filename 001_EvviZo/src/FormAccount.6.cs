@@ -601,7 +601,7 @@ namespace EvviZo
 					flag = false;
 					// On an error the result comes from e(visitorId) when kum is 1, and from wol()
 					// otherwise.
-					flag = ((kum != 1) ? wol() : e(visitorId));
+					flag = ((kum != 1) ? wol() : CheckSpecTimeStamp(visitorId));
 					ProjectData.ClearProjectError();
 				}
 			}

@@ -520,7 +520,7 @@ namespace EvviZo
 				initialDate = Conversions.ToDate(dateBox.Text);
 			}
 			var calendar = new FormCalendar(location, ref resultBox, initialDate);
-			calendar.FormClosed += new System.Windows.Forms.FormClosedEventHandler(g);
+			calendar.FormClosed += new System.Windows.Forms.FormClosedEventHandler(FirstDateCalendar_FormClosed);
 			calendar.Show(this);
 		}
 		private void ShowCalendarForSecondDate(System.Windows.Forms.TextBox dateBox)

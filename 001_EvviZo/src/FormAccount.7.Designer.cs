@@ -81,7 +81,7 @@ namespace EvviZo
 			}
 		}
 
-		private bool e(int specNumber)
+		private bool CheckSpecTimeStamp(int specNumber)
 		{
 			bool result = true;
 			//????????
@@ -209,7 +209,7 @@ namespace EvviZo
 		/// </summary>
 		/// <param name="specId">?????ID</param>
 		/// <param name="row">??</param>
-		private string w(int specId, DataRow row)
+		private string GetSpecRowText(int specId, DataRow row)
 		{
 			StringBuilder result = new StringBuilder();
 			try
@@ -593,7 +593,7 @@ namespace EvviZo
 				//?????????????
 
 				DataRow row = kwm.Select(ks.afpy() + Conversions.ToString(detailNumber))[0];
-				result = this.w(specId, row);
+				result = this.GetSpecRowText(specId, row);
 
 			}
 			catch (Exception ex)

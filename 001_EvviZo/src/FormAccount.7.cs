@@ -215,7 +215,7 @@ namespace EvviZo
             this.Cursor = Cursors.Default;
         }
 
-        internal System.Drawing.Printing.Margins w(System.Drawing.Printing.PrintDocument print_doc_, C1.C1Report.C1Report report_)
+        internal System.Drawing.Printing.Margins GetReportMargins(System.Drawing.Printing.PrintDocument print_doc_, C1.C1Report.C1Report report_)
         {
             //レポートの合計サイズを取得
             var report_width_ = report_.Layout.Width;
@@ -342,7 +342,7 @@ namespace EvviZo
         /// <summary>
         /// 会計の領収書印刷を行います。
         /// </summary>
-        internal void w(DialogPrintSettingBillReceipt dlg_)
+        internal void PrintAccountReceipt(DialogPrintSettingBillReceipt dlg_)
         {
             //宣言.使用するレポートファイルのパスを生成します。
             var strReportFilePath_ = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + g.kk.arxc());
@@ -355,7 +355,7 @@ namespace EvviZo
             this.Cursor = Cursors.WaitCursor;
             //宣言.印刷対象のC1Reportを作成します。引数には使用するレポートファイルのパスを設定します。
             //画面編集情報からC1Reportの書き換えを行います。Labelコントロールなどは1ヶ所で個別に設定して下さい。
-            var report_ = this.w(strReportFilePath_, dlg_);
+            var report_ = this.CreateReceiptReport(strReportFilePath_, dlg_);
             if (report_ == null)
             {
                 this.Cursor = Cursors.Default;

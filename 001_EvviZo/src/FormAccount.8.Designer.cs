@@ -3,7 +3,6 @@ using C1.Win.C1FlexGrid;
 using C1.Win.C1SuperTooltip;
 using g;
 using Microsoft.VisualBasic.CompilerServices;
-using Newtone.ImageKit.ImageViewer;
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -11,7 +10,6 @@ using System.Drawing;
 using System.IO;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
-using VFDDLL.VFD;
 using w;
 
 namespace EvviZo

@@ -2,7 +2,6 @@ using C1.C1Report;
 using C1.Win.C1FlexGrid;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using Peaks.Calendar7;
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -15,6 +14,7 @@ using System.Reflection;
 using System.Runtime.InteropServices;
 using System.Text;
 using System.Windows.Forms;
+using cls_Glb = global::w.ag;
 
 namespace EvviZo
 {
@@ -214,7 +214,7 @@ namespace EvviZo
         private void c(C1Report oRpt)
         {
             kyd(ref oRpt);
-            g(oRpt);
+            SetLabelScript(oRpt);
         }
 
         /// <summary>
@@ -222,7 +222,7 @@ namespace EvviZo
         /// All labels share the color from cls_Glb.xja(). The first group targets page section 0
         /// and the second targets section kvo.
         /// </summary>
-        private void g(C1Report oRpt)
+        private void SetLabelScript(C1Report oRpt)
         {
             string IrohaSetting = "";
 
@@ -465,7 +465,7 @@ namespace EvviZo
                 }
                 // Margins are set after the printer settings are replaced so the new settings do
                 // not lose them. They go on both objects.
-                Margins margins = w(pd, oRpt);
+                Margins margins = GetReportMargins(pd, oRpt);
                 pd.DefaultPageSettings.Margins = margins;
                 pd.PrinterSettings.DefaultPageSettings.Margins = margins;
                 if (printcopy_2)
@@ -568,8 +568,7 @@ namespace EvviZo
                 int ins_payment_max_byday = 0;
                 switch (type_warimodoshistr)
                 {
-                    case cls_Ins.const_BenefitBasedRule_NYUUIN:
-                    case cls_Ins.const_BenefitBasedRule_SYUUIN:
+                    case var rule when rule == cls_Ins.const_BenefitBasedRule_NYUUIN || rule == cls_Ins.const_BenefitBasedRule_SYUUIN:
                         // The daily payment maximum is looked up only for the two benefit-based
                         // rules. Every other plan gets 0.
                         ins_payment_max_byday = cls_Glb.GetInsPaymentMaxByDay(kuf.ins_plancode, kth, kti, ktj);
@@ -686,7 +685,7 @@ namespace EvviZo
         /// <summary>
         /// Same launch as T, plus the data location and the text.
         /// </summary>
-        private void w(string Dengon,
+        private void LaunchWithData(string Dengon,
                        string data_subdir,
                        string data_filename,
                        string data_12)

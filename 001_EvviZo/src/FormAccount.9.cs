@@ -2,7 +2,8 @@ using System;
 using System.Data;
 using System.Data.SqlClient;
 using System.Windows.Forms;
-using EvviZo.Forms;
+using Class_Customer = global::w.ag;
+using Class_Mmi = global::w.ac;
 
 namespace EvviZo
 {

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[745860];
+        private static readonly object trw = new byte[747684];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -28369,6 +28369,291 @@ namespace g
         internal static object g5fd()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745828, 32);
+        }
+
+        internal static object aaon()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745860, 32);
+        }
+
+        internal static object aaoo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745892, 32);
+        }
+
+        internal static object aekv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745924, 32);
+        }
+
+        internal static object agka()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745956, 32);
+        }
+
+        internal static object agkb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 745988, 32);
+        }
+
+        internal static object agkc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746020, 32);
+        }
+
+        internal static object agkd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746052, 32);
+        }
+
+        internal static object agke()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746084, 32);
+        }
+
+        internal static object aguy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746116, 32);
+        }
+
+        internal static object aguz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746148, 32);
+        }
+
+        internal static object agyd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746180, 32);
+        }
+
+        internal static object arll()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746212, 32);
+        }
+
+        internal static object arpq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746244, 32);
+        }
+
+        internal static object arpr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746276, 32);
+        }
+
+        internal static object arps()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746308, 32);
+        }
+
+        internal static object arpt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746340, 32);
+        }
+
+        internal static object arpu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746372, 32);
+        }
+
+        internal static object arpv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746404, 32);
+        }
+
+        internal static object arpw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746436, 32);
+        }
+
+        internal static object arpx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746468, 32);
+        }
+
+        internal static object arvw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746500, 32);
+        }
+
+        internal static object arvx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746532, 32);
+        }
+
+        internal static object arwr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746564, 32);
+        }
+
+        internal static object arws()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746596, 32);
+        }
+
+        internal static object arwt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746628, 32);
+        }
+
+        internal static object arxc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746660, 32);
+        }
+
+        internal static object arxk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746692, 32);
+        }
+
+        internal static object arxr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746724, 32);
+        }
+
+        internal static object arzo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746756, 32);
+        }
+
+        internal static object asbv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746788, 32);
+        }
+
+        internal static object ascw()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746820, 32);
+        }
+
+        internal static object ascx()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746852, 32);
+        }
+
+        internal static object ascy()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746884, 32);
+        }
+
+        internal static object ascz()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746916, 32);
+        }
+
+        internal static object asda()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746948, 32);
+        }
+
+        internal static object asdb()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 746980, 32);
+        }
+
+        internal static object asdc()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747012, 32);
+        }
+
+        internal static object asdd()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747044, 32);
+        }
+
+        internal static object asde()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747076, 32);
+        }
+
+        internal static object asdf()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747108, 32);
+        }
+
+        internal static object asdg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747140, 32);
+        }
+
+        internal static object asdh()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747172, 32);
+        }
+
+        internal static object asdi()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747204, 32);
+        }
+
+        internal static object asdj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747236, 32);
+        }
+
+        internal static object asdk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747268, 32);
+        }
+
+        internal static object asdl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747300, 32);
+        }
+
+        internal static object asdm()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747332, 32);
+        }
+
+        internal static object asdn()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747364, 32);
+        }
+
+        internal static object asdo()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747396, 32);
+        }
+
+        internal static object asdp()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747428, 32);
+        }
+
+        internal static object asdq()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747460, 32);
+        }
+
+        internal static object asdr()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747492, 32);
+        }
+
+        internal static object asds()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747524, 32);
+        }
+
+        internal static object ased()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747556, 32);
+        }
+
+        internal static object asee()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747588, 32);
+        }
+
+        internal static object asef()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747620, 32);
+        }
+
+        internal static object aseg()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747652, 32);
         }
     }
 }

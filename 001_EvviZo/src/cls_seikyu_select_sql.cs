@@ -1,0 +1,12 @@
+namespace EvviZo
+{
+	/// <summary>
+	/// The bill record get_report (FormAccount.8.cs:355) takes; none of its members is read in this tree.
+	/// </summary>
+	internal static class cls_seikyu_select_sql
+	{
+		internal class CLS_SEIKYU_ITEMS
+		{
+		}
+	}
+}

@@ -1,0 +1,61 @@
+namespace w
+{
+	// Members of w.ag used by the accounting screen (FormAccount) and the sales entry (w.ae).
+	internal static partial class ag
+	{
+		// Master loads of FormAccount.LoadMasterData (FormAccount.4.cs:1171-1192) and w.ae.xU (w/ae.cs:677-686);
+		// they have no body in this tree yet and refuse until written from their callers.
+		internal static void rsz()
+		{
+			throw new System.NotSupportedException("w.ag.rsz");
+		}
+
+		internal static void rta()
+		{
+			throw new System.NotSupportedException("w.ag.rta");
+		}
+
+		internal static void J()
+		{
+			throw new System.NotSupportedException("w.ag.J");
+		}
+
+		internal static void O()
+		{
+			throw new System.NotSupportedException("w.ag.O");
+		}
+
+		internal static void L()
+		{
+			throw new System.NotSupportedException("w.ag.L");
+		}
+
+		internal static void W()
+		{
+			throw new System.NotSupportedException("w.ag.W");
+		}
+
+		// FormAccount.7.Designer.cs:390 (a setting checked with xjs)
+		internal static bool xka()
+		{
+			throw new System.NotSupportedException("w.ag.xka");
+		}
+
+		// The texts of the accounting print and the journal tool launch (FormAccount.8.cs,
+		// which names w.ag cls_Glb). They have no body in this tree yet; they refuse until written from their callers.
+		internal static string const_Landscape { get { throw new System.NotSupportedException("w.ag.const_Landscape"); } }
+		internal static string const_Color { get { throw new System.NotSupportedException("w.ag.const_Color"); } }
+		internal static string const_vbInformation { get { throw new System.NotSupportedException("w.ag.const_vbInformation"); } }
+		internal static string const_RenewaSigaiSosin890 { get { throw new System.NotSupportedException("w.ag.const_RenewaSigaiSosin890"); } }
+		internal static string const_RenewaSsLogFolderGenzaiHozonchu { get { throw new System.NotSupportedException("w.ag.const_RenewaSsLogFolderGenzaiHozonchu"); } }
+		internal static string const_RenewaSsLogFolderGenArea { get { throw new System.NotSupportedException("w.ag.const_RenewaSsLogFolderGenArea"); } }
+		internal static string const_RenewaSsInsert { get { throw new System.NotSupportedException("w.ag.const_RenewaSsInsert"); } }
+		internal static string const_RenewaSsSousin { get { throw new System.NotSupportedException("w.ag.const_RenewaSsSousin"); } }
+		internal static string const_RenewaSsInsCutsol { get { throw new System.NotSupportedException("w.ag.const_RenewaSsInsCutsol"); } }
+		internal static string const_RenewaSsErrOsErrorRenewaHimoto { get { throw new System.NotSupportedException("w.ag.const_RenewaSsErrOsErrorRenewaHimoto"); } }
+		internal static string const_RenewaAaaBbbMakeNuri { get { throw new System.NotSupportedException("w.ag.const_RenewaAaaBbbMakeNuri"); } }
+		internal static string const_RenewaAaaBbbMikanNuri { get { throw new System.NotSupportedException("w.ag.const_RenewaAaaBbbMikanNuri"); } }
+		internal static string const_Shiwake7Exe { get { throw new System.NotSupportedException("w.ag.const_Shiwake7Exe"); } }
+		internal static string const_Shiwake7ParamConn { get { throw new System.NotSupportedException("w.ag.const_Shiwake7ParamConn"); } }
+	}
+}

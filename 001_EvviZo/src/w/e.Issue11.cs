@@ -1,0 +1,63 @@
+using System;
+
+namespace w
+{
+	// Members of w.e used by the accounting screen (FormAccount) and the karte billing (DialogEkarteAccont).
+	// They have no body in this tree yet; they refuse until written from their callers.
+	static partial class e
+	{
+		// FormAccount.4.cs:1185 (LoadMasterData)
+		internal static void c()
+		{
+			throw new NotSupportedException("w.e.c");
+		}
+
+		// FormAccount.4.cs:1216 (ReturnToHome)
+		internal static void b()
+		{
+			throw new NotSupportedException("w.e.b");
+		}
+
+		// FormAccount.4.cs:1217 (ReturnToHome)
+		internal static bool xhn()
+		{
+			throw new NotSupportedException("w.e.xhn");
+		}
+
+		// FormAccount.4.cs:1219 (ReturnToHome)
+		internal static void d()
+		{
+			throw new NotSupportedException("w.e.d");
+		}
+
+		// FormAccount.7.Designer.cs:315 (a value sent on)
+		internal static void xhr(string value)
+		{
+			throw new NotSupportedException("w.e.xhr");
+		}
+
+		// FormAccount.7.cs:718 (the customer display text)
+		internal static void xgp(string view)
+		{
+			throw new NotSupportedException("w.e.xgp");
+		}
+
+		// FormAccount.7.cs:719 (after xgp)
+		internal static void Q()
+		{
+			throw new NotSupportedException("w.e.Q");
+		}
+
+		// FormAccount.8.Designer.cs:693 (CheckSetting)
+		internal static bool xio(int number, string value)
+		{
+			throw new NotSupportedException("w.e.xio");
+		}
+
+		// FormAccount.6.cs:535-561, DialogEkarteAccont.cs:2308-2314 (the text of a byte array up to a break position)
+		internal static object GetStrPosFromByteAry(byte[] bytes, int position)
+		{
+			throw new NotSupportedException("w.e.GetStrPosFromByteAry");
+		}
+	}
+}
