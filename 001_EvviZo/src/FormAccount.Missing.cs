@@ -316,10 +316,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.F");
 		}
 
-		// .4.cs:1160 (constructor, after the fields are set)
+		// .4.cs:1160: the constructor's designer call, made (in the VB order) after the fields have their starting values.
 		private void wlq()
 		{
-			throw new NotSupportedException("FormAccount.wlq");
+			InitializeComponent();
 		}
 
 		// .4.cs:1177 (LoadMasterData, after the fee tables)
