@@ -7,6 +7,12 @@ namespace EvviZo
 		// Members the pieces call that no piece of the class holds; each names its callers. Until
 		// their bodies are written from the callers they refuse, as the support layer does (w/e.G2.cs).
 
+		// DialogEkarteAccount_SelectSpec.cs:17,32 (may the karte billing add or edit a spec)
+		internal bool sub_check_active_chart_num_in_error_status()
+		{
+			throw new NotSupportedException("FormConsultHistory.sub_check_active_chart_num_in_error_status");
+		}
+
 		// .8.Designer.cs:660, .9.cs:254
 		private void __n1df697c51d78b5ec8221f245(int p0)
 		{
