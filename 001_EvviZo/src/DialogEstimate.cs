@@ -14,6 +14,9 @@ namespace EvviZo
     using System.Runtime.CompilerServices;
     using System.Text;
     using System.Windows.Forms;
+    using AppSettingInfo = App.Settings.AppConfig;
+    using CommonFunc = global::w.e;
+    using GlobalMethod = global::w.ag;
 
     [DesignerGenerated]
     public partial class DialogEstimate : Form

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[747684];
+        private static readonly object trw = new byte[747780];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -28654,6 +28654,21 @@ namespace g
         internal static object aseg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747652, 32);
+        }
+
+        internal static object g11aa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747684, 32);
+        }
+
+        internal static object g11ab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747716, 32);
+        }
+
+        internal static object g11ac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 747748, 32);
         }
     }
 }

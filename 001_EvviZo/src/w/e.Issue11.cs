@@ -59,5 +59,11 @@ namespace w
 		{
 			throw new NotSupportedException("w.e.GetStrPosFromByteAry");
 		}
+
+		// DialogEstimate.cs:2966 (which names w.e CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
+		internal static decimal fnk_hasu_edit(decimal tax)
+		{
+			return EvviZo.FormAccount.woo(tax);
+		}
 	}
 }
