@@ -37,21 +37,6 @@ namespace EvviZo
         public delegate void FormHidingEventHandler(object sender, EventArgs e);
 
         /// <summary>
-        /// Handlers are kept in oum through Delegate.Combine and Delegate.Remove.
-        /// </summary>
-        public event FormHidingEventHandler FormHiding
-        {
-            add
-            {
-                oum = (FormHidingEventHandler)Delegate.Combine(oum, value);
-            }
-            remove
-            {
-                oum = (FormHidingEventHandler)Delegate.Remove(oum, value);
-            }
-        }
-
-        /// <summary>
         /// nuh is disposed only on an explicit dispose, and base.Dispose runs even if that throws.
         /// </summary>
         protected override void Dispose(bool disposing)

@@ -729,7 +729,7 @@ namespace EvviZo
             {
                 case DmType.Normal:
                     {
-                        g(text, table);
+                        WriteDmText_Normal(text, table);
                         break;
                     }
                 case DmType.Filaria:
@@ -739,7 +739,7 @@ namespace EvviZo
                     }
                 case DmType.Vaccine:
                     {
-                        w(text, table);
+                        WriteDmText_Vaccine(text, table);
                         break;
                     }
                 case DmType.Nomi:
@@ -750,12 +750,12 @@ namespace EvviZo
                 case DmType.Kyoken:
                 case DmType.KyokenIssueList:
                     {
-                        x(text, table);
+                        WriteDmText_Kyoken(text, table);
                         break;
                     }
                 case DmType.PetKind:
                     {
-                        c(text, table);
+                        WriteDmText_PetKind(text, table);
                         break;
                     }
                 case DmType.Unpaid:
@@ -784,14 +784,14 @@ namespace EvviZo
                     }
                 case DmType.FileImport:
                     {
-                        g(text, table);
+                        WriteDmText_Normal(text, table);
                         break;
                     }
                 // GetDmText_NormalTypeと同じ
                 case DmType.PickUp:
                     {
                         // 品切れ商品リスト
-                        W(text, table);
+                        WriteDmText_PickUp(text, table);
                         break;
                     }
             }
@@ -882,7 +882,7 @@ namespace EvviZo
                     }
                 case DmType.Filaria:
                     {
-                        e(text, table);
+                        WriteDmDetail_Filaria(text, table);
                         break;
                     }
                 case DmType.Vaccine:
@@ -892,7 +892,7 @@ namespace EvviZo
                     }
                 case DmType.Nomi:
                     {
-                        v(text, table);
+                        WriteDmDetail_Nomi(text, table);
                         break;
                     }
                 case DmType.Kyoken:

@@ -7,81 +7,16 @@ using C1.Win.C1Sizer;
 
 namespace EvviZo
 {
-	// The parts of FormDM that the main window reaches (constructor, FormHiding, Dispose, the controls of
-	// FormDM.Designer.cs), while the pieces that hold the DM logic under the short names (FormDM.4/.5.cs,
-	// FormDM.7/.8.Designer.cs) and the wrapper fragments (FormDM.cs, .2/.3.cs, .2-.6.Designer.cs) are left out of
-	// the build (see EvviZo.csproj). When those pieces come in, drop the repeats here.
+	// The parts of FormDM that no piece holds: the print setting dialog's call back and the
+	// controls of FormDM.Designer.cs (InitializeComponent).
 	public partial class FormDM
 	{
-		internal enum DmType
-		{
-			Normal = 0,
-			Filaria = 1,
-			Vaccine = 2,
-			Nomi = 3,
-			Kyoken = 4,
-			KyokenIssueList = 5,
-			PetKind = 6,
-			Unpaid = 7,
-			User1 = 8,
-			User2 = 9,
-			User3 = 10,
-			User4 = 11,
-			User5 = 12,
-			ListCustNo = 13,
-			ListKana = 14,
-			FileImport = 15,
-			PickUp = 16
-		}
-
-		public delegate void FormHidingEventHandler(object sender, EventArgs e);
-
-		public event FormHidingEventHandler FormHiding
-		{
-			add
-			{
-				FormHidingEvent = (FormHidingEventHandler)Delegate.Combine(FormHidingEvent, value);
-			}
-			remove
-			{
-				FormHidingEvent = (FormHidingEventHandler)Delegate.Remove(FormHidingEvent, value);
-			}
-		}
-
-		public FormDM()
-		{
-			_dmType = DmType.Normal;
-			InitializeComponent();
-			_btn_home.Click += btn_home_Click;
-		}
-
-		protected override void Dispose(bool disposing)
-		{
-			try
-			{
-				if (disposing && components != null)
-				{
-					components.Dispose();
-				}
-			}
-			finally
-			{
-				base.Dispose(disposing);
-			}
-		}
-
 		// 印刷設定ダイアログの「印刷」から呼ばれる。DM の帳票を組んで印刷する処理 (PrintReport:
 		// FormDM.8.Designer.cs) は DM のロジック片と一緒に入るまで待つ。
 		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
 		{
 		}
 
-		// ホームへ戻る
-		private void btn_home_Click(object sender, EventArgs e)
-		{
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
-			FormHidingEvent?.Invoke(sender, e);
-		}
 
 		private void InitializeComponent()
 		{

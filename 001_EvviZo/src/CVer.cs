@@ -1,0 +1,23 @@
+using System;
+
+namespace EvviZo
+{
+	/// <summary>
+	/// Helpers the DM screen's date boxes and its surname box call (FormDM.4.cs:331-375). They have no body in this
+	/// tree yet; they refuse until written from their callers.
+	/// </summary>
+	internal static class CVer
+	{
+		// FormDM.4.cs:349,375: is the text a valid date; on failure message holds the text shown to the user.
+		internal static bool DatePicker(string text, ref string message)
+		{
+			throw new NotSupportedException("CVer.DatePicker");
+		}
+
+		// FormDM.4.cs:331 (the surname box's MouseClick)
+		internal static void コード挿入1_clsFormDMref(object sender, EventArgs e)
+		{
+			throw new NotSupportedException("CVer.コード挿入1_clsFormDMref");
+		}
+	}
+}

@@ -1,0 +1,335 @@
+using System;
+using System.Data;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class FormDM
+	{
+		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
+		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+
+		// .7.Designer.cs:96: the constructor's designer call, made (in the VB order) after the fields have their
+		// starting values; the home button is joined to its handler zV here, as the designer's wrapper would.
+		private void wyo()
+		{
+			InitializeComponent();
+			_btn_home.Click += zV;
+		}
+
+		// .7.Designer.cs:40 (oto, _cbx_list_pet_adopt, CheckedChanged)
+		private void EE(object sender, EventArgs e)
+		{
+			throw new NotSupportedException("FormDM.EE");
+		}
+
+		// .7.Designer.cs:57 (Activated)
+		private void t3(object sender, EventArgs e)
+		{
+			throw new NotSupportedException("FormDM.t3");
+		}
+
+		// .7.Designer.cs:59 (Shown)
+		private void tV(object sender, EventArgs e)
+		{
+			throw new NotSupportedException("FormDM.tV");
+		}
+
+		// .7.Designer.cs:103 (Load)
+		private void wyz()
+		{
+			throw new NotSupportedException("FormDM.wyz");
+		}
+
+		// .7.Designer.cs:179 (before FormHiding is raised)
+		private void bn()
+		{
+			throw new NotSupportedException("FormDM.bn");
+		}
+
+		// .7.Designer.cs:711,716
+		private void z(bool p0)
+		{
+			throw new NotSupportedException("FormDM.z");
+		}
+
+		// .7.Designer.cs:564 (the query of one DM type)
+		private string L()
+		{
+			throw new NotSupportedException("FormDM.L");
+		}
+
+		// .7.Designer.cs:595 (the query of one DM type)
+		private string wyy()
+		{
+			throw new NotSupportedException("FormDM.wyy");
+		}
+
+		// .7.Designer.cs:598 (the query of one DM type)
+		private string xax()
+		{
+			throw new NotSupportedException("FormDM.xax");
+		}
+
+		// .7.Designer.cs:621 (the query of one DM type)
+		private string U()
+		{
+			throw new NotSupportedException("FormDM.U");
+		}
+
+		// .7.Designer.cs:624 (the query of one DM type)
+		private string o()
+		{
+			throw new NotSupportedException("FormDM.o");
+		}
+
+		// .7.Designer.cs:627 (the query of one DM type)
+		private string p()
+		{
+			throw new NotSupportedException("FormDM.p");
+		}
+
+		// .7.Designer.cs:630 (the query of one DM type)
+		private string Z()
+		{
+			throw new NotSupportedException("FormDM.Z");
+		}
+
+		// .7.Designer.cs:645 (the query of one DM type)
+		private string I()
+		{
+			throw new NotSupportedException("FormDM.I");
+		}
+
+		// .7.Designer.cs:648 (the query of one DM type)
+		private string wzy()
+		{
+			throw new NotSupportedException("FormDM.wzy");
+		}
+
+		// .7.Designer.cs:567 (the query of one DM type)
+		private object wyt()
+		{
+			throw new NotSupportedException("FormDM.wyt");
+		}
+
+		// .7.Designer.cs:570 (the query of one DM type)
+		private object wyp()
+		{
+			throw new NotSupportedException("FormDM.wyp");
+		}
+
+		// .7.Designer.cs:573 (the query of one DM type)
+		private object wza()
+		{
+			throw new NotSupportedException("FormDM.wza");
+		}
+
+		// .7.Designer.cs:576 (the query of one DM type)
+		private object wyq()
+		{
+			throw new NotSupportedException("FormDM.wyq");
+		}
+
+		// .7.Designer.cs:579 (the query of one DM type)
+		private object xac()
+		{
+			throw new NotSupportedException("FormDM.xac");
+		}
+
+		// .8.Designer.cs:108 (PrintReport: one DM type)
+		private void xam()
+		{
+			throw new NotSupportedException("FormDM.xam");
+		}
+
+		// .8.Designer.cs:113 (PrintReport: one DM type)
+		private void xah()
+		{
+			throw new NotSupportedException("FormDM.xah");
+		}
+
+		// .8.Designer.cs:118 (PrintReport: one DM type)
+		private void xai()
+		{
+			throw new NotSupportedException("FormDM.xai");
+		}
+
+		// .8.Designer.cs:123 (PrintReport: one DM type)
+		private void xaj()
+		{
+			throw new NotSupportedException("FormDM.xaj");
+		}
+
+		// .8.Designer.cs:128 (PrintReport: one DM type)
+		private void xak()
+		{
+			throw new NotSupportedException("FormDM.xak");
+		}
+
+		// .8.Designer.cs:138 (PrintReport: one DM type)
+		private void xal()
+		{
+			throw new NotSupportedException("FormDM.xal");
+		}
+
+		// .8.Designer.cs:143 (PrintReport: one DM type)
+		private void xap()
+		{
+			throw new NotSupportedException("FormDM.xap");
+		}
+
+		// .8.Designer.cs:154 (PrintReport: one DM type)
+		private void xas()
+		{
+			throw new NotSupportedException("FormDM.xas");
+		}
+
+		// .8.Designer.cs:159 (PrintReport: one DM type)
+		private void xaq()
+		{
+			throw new NotSupportedException("FormDM.xaq");
+		}
+
+		// .8.Designer.cs:164 (PrintReport: one DM type)
+		private void xar()
+		{
+			throw new NotSupportedException("FormDM.xar");
+		}
+
+		// .8.Designer.cs:732,787 (Normal, FileImport; the piece names it g, which the namespace g hides), WriteDmText
+		private void WriteDmText_Normal(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmText_Normal");
+		}
+
+		// .8.Designer.cs:737 (Filaria), WriteDmText
+		private void xbn(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.xbn");
+		}
+
+		// .8.Designer.cs:742 (Vaccine; the piece names it w, which the namespace w hides), WriteDmText
+		private void WriteDmText_Vaccine(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmText_Vaccine");
+		}
+
+		// .8.Designer.cs:747 (Nomi), WriteDmText
+		private void ovc(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.ovc");
+		}
+
+		// .8.Designer.cs:753 (Kyoken; the piece names it x, which the type w.x hides), WriteDmText
+		private void WriteDmText_Kyoken(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmText_Kyoken");
+		}
+
+		// .8.Designer.cs:758 (PetKind; the piece names it c, which the type w.c hides), WriteDmText
+		private void WriteDmText_PetKind(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmText_PetKind");
+		}
+
+		// .8.Designer.cs:763 (Unpaid), WriteDmText
+		private void F(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.F");
+		}
+
+		// .8.Designer.cs:772 (User1-5), WriteDmText
+		private void __n7902699be42c8a8e46fbbb45(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.__n7902699be42c8a8e46fbbb45");
+		}
+
+		// .8.Designer.cs:777 (ListCustNo), WriteDmText
+		private void b(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.b");
+		}
+
+		// .8.Designer.cs:782 (ListKana), WriteDmText
+		private void Q(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.Q");
+		}
+
+		// .8.Designer.cs:794 (PickUp; the piece names it W, which the type w.W hides), WriteDmText
+		private void WriteDmText_PickUp(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmText_PickUp");
+		}
+
+		// .8.Designer.cs:880,935, WriteDmDetail
+		private void r(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.r");
+		}
+
+		// .8.Designer.cs:885 (the piece names it e, which the type w.e hides), WriteDmDetail
+		private void WriteDmDetail_Filaria(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmDetail_Filaria");
+		}
+
+		// .8.Designer.cs:890, WriteDmDetail
+		private void __n2c624232cdd221771294dfbb(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.__n2c624232cdd221771294dfbb");
+		}
+
+		// .8.Designer.cs:895 (the piece names it v, which the type w.v hides), WriteDmDetail
+		private void WriteDmDetail_Nomi(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.WriteDmDetail_Nomi");
+		}
+
+		// .8.Designer.cs:901, WriteDmDetail
+		private void G(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.G");
+		}
+
+		// .8.Designer.cs:906, WriteDmDetail
+		private void H(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.H");
+		}
+
+		// .8.Designer.cs:911, WriteDmDetail
+		private void z(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.z");
+		}
+
+		// .8.Designer.cs:920, WriteDmDetail
+		private void q(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.q");
+		}
+
+		// .8.Designer.cs:925, WriteDmDetail
+		private void K(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.K");
+		}
+
+		// .8.Designer.cs:930, WriteDmDetail
+		private void s(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.s");
+		}
+
+		// .8.Designer.cs:941, WriteDmDetail
+		private void d(string text, DataTable table)
+		{
+			throw new NotSupportedException("FormDM.d");
+		}
+
+		// .5.cs:415: a control the piece names by its short name whose control in FormDM.Designer.cs is not evident.
+		private Control vnn { get { throw new NotSupportedException("FormDM.vnn"); } }
+	}
+}
