@@ -52,7 +52,7 @@ namespace EvviZo {
             if (!Conversions.ToBoolean(flexGrid[e.Row, (string)global::g.kk.aefc()])) {
                 if (e.Row % 2 == 0) {
                     if (Operators.CompareString(flexGrid.Cols[e.Col].Name, (string)global::g.kk.yjk(), false) == 0 &&
-                        global::w.e.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), "")) != 0) {
+                        Conversions.ToInteger(global::w.e.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
                         e.Style = flexGrid.Styles[rae];
                     }
                 }
@@ -62,7 +62,7 @@ namespace EvviZo {
                     if (Operators.CompareString(cname1, (string)global::g.kk.aeee(), false) == 0) {
                         object item = flexGrid[e.Row, e.Col];
                         if (item != null) {
-                            int UTIWAKE = global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(item));
+                            int UTIWAKE = Conversions.ToInteger(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(item)));
 
                             if (UTIWAKE > 0) {
                                 e.Style = flexGrid.Styles[raa];
@@ -114,7 +114,7 @@ namespace EvviZo {
             string cname = flexGrid.Cols[e.Col].Name;
 
             if (Operators.CompareString(cname, (string)global::g.kk.aeev(), false) == 0) {
-                if (global::w.e.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), "")) != 0) {
+                if (Conversions.ToInteger(global::w.e.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
                     e.Style = flexGrid.Styles[rag];
                 }
             }

@@ -4,6 +4,8 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using static g.CommonData;
+using ColorSettings = global::w.ac;
+using GradButton = global::w.e;
 
 namespace EvviZo
 {
@@ -20,7 +22,7 @@ namespace EvviZo
             // The image is drawn at a fixed offset of (7, 8) and scaled by APPSIZE, so the icon
             // grows with the application scale factor.
             var imgRect = new RectangleF(new PointF(7, 8), new SizeF(homeImage.Width * MDIParentStart.APPSIZE, homeImage.Height * MDIParentStart.APPSIZE));
-            w.GradButton.DrawImgGradBtn((Button)sender, homeImage, imgRect, w.ColorSettings.colorsHomeBtnNormal, w.ColorSettings.colorsHomeBtnOnMouse);
+            GradButton.DrawImgGradBtn((Button)sender, homeImage, imgRect, ColorSettings.colorsHomeBtnNormal, ColorSettings.colorsHomeBtnOnMouse);
         }
         private void fixHomeImgSize(object sender, MouseEventArgs e)
         {
@@ -28,14 +30,14 @@ namespace EvviZo
             // Same drawing as buttonEffect, run on mouse events so the icon size stays scaled
             // after the button repaints.
             var imgRect = new RectangleF(new Point(7, 8), new SizeF(homeImage.Width * MDIParentStart.APPSIZE, homeImage.Height * MDIParentStart.APPSIZE));
-            w.GradButton.DrawImgGradBtn((Button)sender, homeImage, imgRect, w.ColorSettings.colorsHomeBtnNormal, w.ColorSettings.colorsHomeBtnOnMouse);
+            GradButton.DrawImgGradBtn((Button)sender, homeImage, imgRect, ColorSettings.colorsHomeBtnNormal, ColorSettings.colorsHomeBtnOnMouse);
         }
 
         private void setFocusedbtn(object sender, EventArgs e)
         {
             // Resets all gradient button colors before marking the clicked one, so that only one
             // button shows as focused.
-            w.GradButton.btnResetColor();
+            GradButton.btnResetColor();
             if (rav != null)
             {
                 // Returns the previously focused button to its default visual-style background.

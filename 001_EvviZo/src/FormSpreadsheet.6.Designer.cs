@@ -131,7 +131,7 @@ namespace EvviZo {
 				
 				book.Save(fileName);
 				
-				global::App.Settings.FileUtility.ShowNotice(global::g.ResourceStrings.aebu());
+				global::w.e.ShowNotice(global::g.ResourceStrings.aebu());
 				
 				
 			} catch (Exception ex2) {
@@ -163,7 +163,7 @@ namespace EvviZo {
 		private void FlushErrorLog()
 		{
 			if (this.rdd != null) {
-				global::App.Settings.FileUtility.xho(this.rdd.ToString());
+				global::w.e.xho(this.rdd.ToString());
 				this.rdd.Clear();
 				this.rdd = null;
 			}
@@ -172,11 +172,11 @@ namespace EvviZo {
 		{
 			bool result = false;
 			string message;
-			if (global::App.Settings.MasterDataCache.xko()) {
+			if (global::w.ag.xko()) {
 				if (!global::Microsoft.VisualBasic.CompilerServices.Versioned.IsNumeric(code)) {
 					code = global::g.ResourceStrings.zaf();
 				}
-				if (global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(global::App.Settings.MasterDataCache.i(), code, false) == 0) {
+				if (global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(global::w.ag.i(), code, false) == 0) {
 					result = true;
 				} else {
 					result = false;

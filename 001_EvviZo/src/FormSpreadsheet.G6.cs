@@ -4,33 +4,11 @@ using System.Windows.Forms;
 namespace EvviZo
 {
 	// Sales spreadsheet screen (mode 8): the designer part for the controls declared in FormSpreadsheet.cs, and the
-	// members MDIParentStart uses (constructor, FormHiding). Most other pieces of this class are left out of the build
-	// for now (EvviZo.csproj, "Files left out"); the enums and FormHidingEventHandler below are their
-	// FormSpreadsheet.6.Designer.cs declarations, the constructor and FormHiding those of FormSpreadsheet.2.cs, and
-	// Dispose that of FormSpreadsheet.Designer.cs: drop these copies when those pieces join.
+	// members MDIParentStart uses (constructor, FormHiding). The constructor and FormHiding are those of
+	// FormSpreadsheet.2.cs, Dispose that of FormSpreadsheet.Designer.cs, pieces left out of the build (EvviZo.csproj,
+	// "Files left out"): drop these copies when those pieces join.
 	public partial class FormSpreadsheet
 	{
-		enum DispDataType : int {
-			SalesAndWosales,
-			PayAndIns
-		}
-		enum DispSalesType : int {
-			Both,
-			Sales,
-			WoSales
-		}
-		enum DispPayInsType : int {
-			Both,
-			Payment,
-			Ins
-		}
-		enum GraphType : int {
-			Bar,
-			XYPlot
-		}
-
-		public delegate void FormHidingEventHandler(object sender, EventArgs e);
-
 		public event FormSpreadsheet.FormHidingEventHandler FormHiding
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[747780];
+        private static readonly object trw = new byte[751588];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -13046,12 +13046,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647748, 32);
         }
 
-        internal static object aebo()
+        internal static string aebo()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647780, 32);
         }
 
-        internal static object aebp()
+        internal static string aebp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647812, 32);
         }
@@ -13061,12 +13061,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647844, 32);
         }
 
-        internal static object aebr()
+        internal static string aebr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647876, 32);
         }
 
-        internal static object aebs()
+        internal static string aebs()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 647908, 32);
         }
@@ -28669,6 +28669,601 @@ namespace g
         internal static object g11ac()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747748, 32);
+        }
+
+        internal static string CPCODE_SJIS
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747780, 32); }
+        }
+
+        internal static string SPREADSHEET_0001
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747812, 32); }
+        }
+
+        internal static string SPREADSHEET_0002
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747844, 32); }
+        }
+
+        internal static string SPREADSHEET_0003
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747876, 32); }
+        }
+
+        internal static string SPREADSHEET_0004
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747908, 32); }
+        }
+
+        internal static string SPREADSHEET_0005
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747940, 32); }
+        }
+
+        internal static string SPREADSHEET_0006
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747972, 32); }
+        }
+
+        internal static string SPREADSHEET_0007
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748004, 32); }
+        }
+
+        internal static string SPREADSHEET_0008
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748036, 32); }
+        }
+
+        internal static string SPREADSHEET_0009
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748068, 32); }
+        }
+
+        internal static string SPREADSHEET_0010
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748100, 32); }
+        }
+
+        internal static string SPREADSHEET_00101
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748132, 32); }
+        }
+
+        internal static string SPREADSHEET_00106
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748164, 32); }
+        }
+
+        internal static string SPREADSHEET_0011
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748196, 32); }
+        }
+
+        internal static string SPREADSHEET_0012
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748228, 32); }
+        }
+
+        internal static string SPREADSHEET_0013
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748260, 32); }
+        }
+
+        internal static string SPREADSHEET_0014
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748292, 32); }
+        }
+
+        internal static string SPREADSHEET_0015
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748324, 32); }
+        }
+
+        internal static string SPREADSHEET_0016
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748356, 32); }
+        }
+
+        internal static string SPREADSHEET_0017
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748388, 32); }
+        }
+
+        internal static string SPREADSHEET_0018
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748420, 32); }
+        }
+
+        internal static string SPREADSHEET_0019
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748452, 32); }
+        }
+
+        internal static string SPREADSHEET_0020
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748484, 32); }
+        }
+
+        internal static string SPREADSHEET_0021
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748516, 32); }
+        }
+
+        internal static string SPREADSHEET_0022
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748548, 32); }
+        }
+
+        internal static string SPREADSHEET_0023
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748580, 32); }
+        }
+
+        internal static string SPREADSHEET_0024
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748612, 32); }
+        }
+
+        internal static string SPREADSHEET_0025
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748644, 32); }
+        }
+
+        internal static string SPREADSHEET_0026
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748676, 32); }
+        }
+
+        internal static string SPREADSHEET_0027
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748708, 32); }
+        }
+
+        internal static string SPREADSHEET_0028
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748740, 32); }
+        }
+
+        internal static string SPREADSHEET_0029
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748772, 32); }
+        }
+
+        internal static string SPREADSHEET_0030
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748804, 32); }
+        }
+
+        internal static string SPREADSHEET_0031
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748836, 32); }
+        }
+
+        internal static string SPREADSHEET_0033
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748868, 32); }
+        }
+
+        internal static string SPREADSHEET_0034
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748900, 32); }
+        }
+
+        internal static string SPREADSHEET_0035
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748932, 32); }
+        }
+
+        internal static string SPREADSHEET_0036
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748964, 32); }
+        }
+
+        internal static string SPREADSHEET_0037
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 748996, 32); }
+        }
+
+        internal static string SPREADSHEET_0038
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749028, 32); }
+        }
+
+        internal static string SPREADSHEET_0039
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749060, 32); }
+        }
+
+        internal static string SPREADSHEET_00395
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749092, 32); }
+        }
+
+        internal static string SPREADSHEET_00396
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749124, 32); }
+        }
+
+        internal static string SPREADSHEET_00398
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749156, 32); }
+        }
+
+        internal static string SPREADSHEET_0040
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749188, 32); }
+        }
+
+        internal static string SPREADSHEET_0041
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749220, 32); }
+        }
+
+        internal static string SPREADSHEET_0042
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749252, 32); }
+        }
+
+        internal static string SPREADSHEET_0043
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749284, 32); }
+        }
+
+        internal static string SPREADSHEET_0044
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749316, 32); }
+        }
+
+        internal static string SPREADSHEET_0045
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749348, 32); }
+        }
+
+        internal static string SPREADSHEET_0046
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749380, 32); }
+        }
+
+        internal static string SPREADSHEET_0047
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749412, 32); }
+        }
+
+        internal static string SPREADSHEET_0048
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749444, 32); }
+        }
+
+        internal static string SPREADSHEET_0049
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749476, 32); }
+        }
+
+        internal static string SPREADSHEET_0050
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749508, 32); }
+        }
+
+        internal static string SPREADSHEET_0051
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749540, 32); }
+        }
+
+        internal static string SPREADSHEET_0052
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749572, 32); }
+        }
+
+        internal static string SPREADSHEET_0053
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749604, 32); }
+        }
+
+        internal static string SPREADSHEET_0054
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749636, 32); }
+        }
+
+        internal static string SPREADSHEET_0055
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749668, 32); }
+        }
+
+        internal static string SPREADSHEET_0056
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749700, 32); }
+        }
+
+        internal static string SPREADSHEET_0057
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749732, 32); }
+        }
+
+        internal static string SPREADSHEET_0058
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749764, 32); }
+        }
+
+        internal static string SPREADSHEET_0059
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749796, 32); }
+        }
+
+        internal static string SPREADSHEET_0060
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749828, 32); }
+        }
+
+        internal static string SPREADSHEET_0061
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749860, 32); }
+        }
+
+        internal static string SPREADSHEET_0062
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749892, 32); }
+        }
+
+        internal static string SPREADSHEET_0063
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749924, 32); }
+        }
+
+        internal static string SPREADSHEET_0064
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749956, 32); }
+        }
+
+        internal static string SPREADSHEET_0065
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 749988, 32); }
+        }
+
+        internal static string SPREADSHEET_0067
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750020, 32); }
+        }
+
+        internal static string SPREADSHEET_0068
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750052, 32); }
+        }
+
+        internal static string SPREADSHEET_0069
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750084, 32); }
+        }
+
+        internal static string SPREADSHEET_0070
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750116, 32); }
+        }
+
+        internal static string SPREADSHEET_0071
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750148, 32); }
+        }
+
+        internal static string SPREADSHEET_0072
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750180, 32); }
+        }
+
+        internal static string SPREADSHEET_0073
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750212, 32); }
+        }
+
+        internal static string SPREADSHEET_0074
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750244, 32); }
+        }
+
+        internal static string SPREADSHEET_0075
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750276, 32); }
+        }
+
+        internal static string SPREADSHEET_0077
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750308, 32); }
+        }
+
+        internal static string SPREADSHEET_0078
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750340, 32); }
+        }
+
+        internal static string SPREADSHEET_0079
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750372, 32); }
+        }
+
+        internal static string SPREADSHEET_0080
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750404, 32); }
+        }
+
+        internal static string SPREADSHEET_0081
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750436, 32); }
+        }
+
+        internal static string SPREADSHEET_00812
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750468, 32); }
+        }
+
+        internal static string SPREADSHEET_0082
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750500, 32); }
+        }
+
+        internal static string SPREADSHEET_0083
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750532, 32); }
+        }
+
+        internal static string SPREADSHEET_0084
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750564, 32); }
+        }
+
+        internal static string SPREADSHEET_0085
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750596, 32); }
+        }
+
+        internal static string SPREADSHEET_0121
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750628, 32); }
+        }
+
+        internal static string SPREADSHEET_0122
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750660, 32); }
+        }
+
+        internal static string SPREADSHEET_0123
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750692, 32); }
+        }
+
+        internal static string SPREADSHEET_0124
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750724, 32); }
+        }
+
+        internal static string SPREADSHEET_0125
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750756, 32); }
+        }
+
+        internal static string SPREADSHEET_0126
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750788, 32); }
+        }
+
+        internal static string SPREADSHEET_0127
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750820, 32); }
+        }
+
+        internal static string SPREADSHEET_0128
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750852, 32); }
+        }
+
+        internal static string SPREADSHEET_0129
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750884, 32); }
+        }
+
+        internal static string SPREADSHEET_0130
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750916, 32); }
+        }
+
+        internal static string SPREADSHEET_0131
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750948, 32); }
+        }
+
+        internal static string SPREADSHEET_0132
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 750980, 32); }
+        }
+
+        internal static string SPREADSHEET_0133
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 751012, 32); }
+        }
+
+        internal static string SPREADSHEET_0134
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 751044, 32); }
+        }
+
+        internal static string SYSTEM_MSG_0005
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 751076, 32); }
+        }
+
+        internal static string SYSTEM_MSG_0078
+        {
+            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 751108, 32); }
+        }
+
+        internal static object aebj()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751140, 32);
+        }
+
+        internal static object aebk()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751172, 32);
+        }
+
+        internal static object aebl()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751204, 32);
+        }
+
+        internal static object aebt()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751236, 32);
+        }
+
+        internal static object aebu()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751268, 32);
+        }
+
+        internal static object aebv()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751300, 32);
+        }
+
+        internal static object g12aa()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751332, 32);
+        }
+
+        internal static object g12ab()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751364, 32);
+        }
+
+        internal static object g12ac()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751396, 32);
+        }
+
+        internal static object g12ad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751428, 32);
+        }
+
+        internal static object g12ae()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751460, 32);
+        }
+
+        internal static object g12af()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751492, 32);
+        }
+
+        internal static object g12ag()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751524, 32);
+        }
+
+        internal static object g12ah()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751556, 32);
         }
     }
 }

@@ -1,0 +1,160 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class FormSpreadsheet
+	{
+		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
+		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+
+		// .3.cs:418-427: the calendar of the date boxes, kept through the accessors of .6.Designer.cs as the
+		// other short-named members are.
+		private FormCalendar frm_calendar
+		{
+			get { return FormSpreadsheetAccessors.GetCalendar(this); }
+			set { FormSpreadsheetAccessors.SetCalendar(this, value); }
+		}
+
+		// .6.Designer.cs:205 (DisposeForm): the container the form disposes.
+		private System.ComponentModel.IContainer qsm
+		{
+			get { return components; }
+		}
+
+		// .6.Designer.cs:221 (SetCalendar): the calendar's FormClosed handler is the one .3.cs writes for it.
+		private void rde(object sender, FormClosedEventArgs e)
+		{
+			closeDateButton(sender, e);
+		}
+
+		// .6.Designer.cs:220 (SetCalendar: the calendar's FormClosing)
+		private void O(object sender, FormClosingEventArgs e)
+		{
+			throw new NotSupportedException("FormSpreadsheet.O");
+		}
+
+		// .6.Designer.cs:255 (SetDropDownItems: the item drop-down's FormClosed)
+		private void a(object sender, FormClosedEventArgs e)
+		{
+			throw new NotSupportedException("FormSpreadsheet.a");
+		}
+
+		// .3.Designer.cs:28
+		private void K(bool p0)
+		{
+			throw new NotSupportedException("FormSpreadsheet.K");
+		}
+
+		// .3.Designer.cs:219
+		private void WA()
+		{
+			throw new NotSupportedException("FormSpreadsheet.WA");
+		}
+
+		// .3.Designer.cs:222
+		private void W3()
+		{
+			throw new NotSupportedException("FormSpreadsheet.W3");
+		}
+
+		// .3.Designer.cs:223,365
+		private void WJ()
+		{
+			throw new NotSupportedException("FormSpreadsheet.WJ");
+		}
+
+		// .3.Designer.cs:383
+		private void WD()
+		{
+			throw new NotSupportedException("FormSpreadsheet.WD");
+		}
+
+		// .3.Designer.cs:384
+		private void xcl()
+		{
+			throw new NotSupportedException("FormSpreadsheet.xcl");
+		}
+
+		// .3.Designer.cs:387
+		private void xcm()
+		{
+			throw new NotSupportedException("FormSpreadsheet.xcm");
+		}
+
+		// .3.Designer.cs:388
+		private void s(bool p0)
+		{
+			throw new NotSupportedException("FormSpreadsheet.s");
+		}
+
+		// .3.Designer.cs:391
+		private void xcn()
+		{
+			throw new NotSupportedException("FormSpreadsheet.xcn");
+		}
+
+		// .3.Designer.cs:392
+		private void xco()
+		{
+			throw new NotSupportedException("FormSpreadsheet.xco");
+		}
+
+		// .3.Designer.cs:324-357 (one sheet section each)
+		private void rey(int index)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rey");
+		}
+
+		private void rez(int index)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rez");
+		}
+
+		private void rfa(int index)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rfa");
+		}
+
+		private void rfb(int index)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rfb");
+		}
+
+		private void rfc(int index)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rfc");
+		}
+
+		private void rfd(int index)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rfd");
+		}
+
+		// .3.Designer.cs:423,443
+		private void t(string name, DataTable table)
+		{
+			throw new NotSupportedException("FormSpreadsheet.t");
+		}
+
+		// .5.cs:149, .5.designer.cs:199 (the table of one section)
+		private DataTable x(int sectionNumber)
+		{
+			throw new NotSupportedException("FormSpreadsheet.x");
+		}
+
+		// .5.cs:235, .5.designer.cs:276 (the rows of one section)
+		private List<string[]> a(int sectionNumber, bool p1)
+		{
+			throw new NotSupportedException("FormSpreadsheet.a");
+		}
+
+		// .5.designer.cs:343,370 (writes a table to a file)
+		private void E(string filePath, DataTable table)
+		{
+			throw new NotSupportedException("FormSpreadsheet.E");
+		}
+	}
+}
