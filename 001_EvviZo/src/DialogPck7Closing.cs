@@ -10,6 +10,7 @@ using System.Drawing;
 using System.Runtime.CompilerServices;
 using System.Text;
 using System.Windows.Forms;
+using AppConfig = App.Settings.AppConfig;
 namespace EvviZo
 {
 	[DesignerGenerated()]
