@@ -10,6 +10,8 @@ using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using Resources = g.kk;
+using GeneralUtils = global::w.e;
+using Tables = App.Settings.AppConfig;
 
 namespace EvviZo
 {

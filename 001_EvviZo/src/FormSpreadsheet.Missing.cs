@@ -156,5 +156,23 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormSpreadsheet.E");
 		}
+
+		// .4.cs: the export's error log under the names that piece gives it (err_make adds a line, errOutput writes
+		// what was gathered), as wi and xcv of FormSpreadsheet.Names.cs do.
+		private void err_make(string text)
+		{
+			wi(text);
+		}
+
+		private void errOutput()
+		{
+			xcv();
+		}
+
+		// .4.cs:231,257,262 (writes a table to the export file)
+		private void M(string path, DataTable table)
+		{
+			throw new NotSupportedException("FormSpreadsheet.M");
+		}
 	}
 }

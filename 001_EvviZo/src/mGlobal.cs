@@ -1,0 +1,26 @@
+using System;
+
+namespace EvviZo
+{
+	/// <summary>
+	/// The login state and the terminal name/ID the sales export writes into its file header (FormSpreadsheet.4.cs:57-180).
+	/// They have no body in this tree yet; they refuse until written from their callers.
+	/// </summary>
+	internal static class mGlobal
+	{
+		internal static bool hasLogin()
+		{
+			throw new NotSupportedException("mGlobal.hasLogin");
+		}
+
+		internal static string getPCTNM()
+		{
+			throw new NotSupportedException("mGlobal.getPCTNM");
+		}
+
+		internal static string getPCTID()
+		{
+			throw new NotSupportedException("mGlobal.getPCTID");
+		}
+	}
+}
