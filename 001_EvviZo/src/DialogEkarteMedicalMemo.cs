@@ -244,7 +244,7 @@ namespace EvviZo
 			// nothing.
 			if (!Information.IsDBNull(dt.Rows[0][modHorseKarte.CONSULT_USER_MODIFIED]))
 			{
-				if (Strings.Compare(Conversions.ToString(dt.Rows[0][modHorseKarte.CONSULT_USER_MODIFIED]), "", false) != 0)
+				if (string.Compare(Conversions.ToString(dt.Rows[0][modHorseKarte.CONSULT_USER_MODIFIED]), "", false) != 0)
 				{
 					// The stored value is a tab-separated list of entries; only the first entry
 					// containing the user marker is removed, so the new entry replaces it instead

@@ -1,0 +1,111 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class DialogEkarteAccont
+	{
+		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
+		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+
+		// .cs:1905
+		private void load_set_spec()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.load_set_spec");
+		}
+
+		// .cs:1907,2055
+		private void DisplatContents()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.DisplatContents");
+		}
+
+		// .cs:1912
+		private void load_spec(int flag_transfer)
+		{
+			throw new NotSupportedException("DialogEkarteAccont.load_spec");
+		}
+
+		// .cs:1913
+		private void load_spec_detail(int flag_transfer)
+		{
+			throw new NotSupportedException("DialogEkarteAccont.load_spec_detail");
+		}
+
+		// .cs:1925
+		private void input_load_common_data()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.input_load_common_data");
+		}
+
+		// .cs:1926
+		private void load_karte_info()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.load_karte_info");
+		}
+
+		// .cs:1930
+		private void load_returner_Event()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.load_returner_Event");
+		}
+
+		// .cs:1931
+		private void load_returner_Eval()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.load_returner_Eval");
+		}
+
+		// .cs:1946
+		private bool can_save_spec(int flag_transfer)
+		{
+			throw new NotSupportedException("DialogEkarteAccont.can_save_spec");
+		}
+
+		// .cs:2088,2159
+		private void output_element_by_selectget(DataRow[] rows)
+		{
+			throw new NotSupportedException("DialogEkarteAccont.output_element_by_selectget");
+		}
+
+		// .cs:2246
+		private bool is_input_complete()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.is_input_complete");
+		}
+
+		// .cs:2249
+		private bool check_spec_input()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.check_spec_input");
+		}
+
+		// .cs:2252
+		private bool insert_spec()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.insert_spec");
+		}
+
+		// .cs:2824,2828
+		private void sort_spec_detail_rows()
+		{
+			throw new NotSupportedException("DialogEkarteAccont.sort_spec_detail_rows");
+		}
+
+		// (tool tip Popup)
+		private void c1SuperTooltip1_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		{
+			throw new NotSupportedException("DialogEkarteAccont.c1SuperTooltip1_Popup");
+		}
+
+		// (tool tip Popup)
+		private void c1SuperTooltip2_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		{
+			throw new NotSupportedException("DialogEkarteAccont.c1SuperTooltip2_Popup");
+		}
+	}
+}

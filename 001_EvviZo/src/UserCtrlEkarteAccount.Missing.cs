@@ -1,0 +1,129 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Data.SqlClient;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	public partial class UserCtrlEkarteAccount
+	{
+		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
+		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+
+		// .cs:2054
+		private void xkz()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xkz");
+		}
+
+		// .cs:2076
+		private void xlj()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xlj");
+		}
+
+		// .cs:2077
+		private void xlb()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xlb");
+		}
+
+		// .cs:2078
+		private void xlh()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xlh");
+		}
+
+		// .cs:2079
+		private void xll()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xll");
+		}
+
+		// .cs:2080
+		private void xlc()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xlc");
+		}
+
+		// .cs:2086,2230
+		private void Z()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.Z");
+		}
+
+		// .cs:2292,2404 (the picked rows)
+		private void a(DataRow[] rows)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+		}
+
+		// .cs:1292 (KeyDownEdit)
+		private void a(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+		}
+
+		// .cs:2246 (FormClosed)
+		private void a(object sender, FormClosedEventArgs e)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+		}
+
+		// .cs:2777
+		private void hT()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.hT");
+		}
+
+		// .cs:3216 (tool tip Popup)
+		private void sgk(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.sgk");
+		}
+
+		// .cs:3232 (tool tip Popup)
+		private void sgl(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.sgl");
+		}
+
+		// .cs:3285,3294
+		private void I()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.I");
+		}
+
+		// DialogEkarteTreatAndPs.cs:970 (adds a set to the account)
+		internal bool b(int set_id, string pet_id)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.b");
+		}
+
+		// DialogEkarteTreatAndPs.cs:1112 (saves the account with the treatment)
+		internal void sge(SqlCommand sql_cmd, string now_str)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.sge");
+		}
+
+		// DialogEkarteTreatAndPs.cs:230 (may the treatment be saved with the account)
+		internal bool xld()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.xld");
+		}
+
+		// DialogEkarteTreatAndPs.cs:232
+		internal bool sgi()
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.sgi");
+		}
+
+		// DialogEkarteTreatAndPs.cs:975 (adds a fee item with its count to the account)
+		internal bool a(string code, string pet_id, int count)
+		{
+			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+		}
+	}
+}

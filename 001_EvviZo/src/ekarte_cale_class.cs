@@ -1,0 +1,42 @@
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace EvviZo
+{
+	/// <summary>
+	/// Helpers of the karte item list's input boxes (UserCtrlEkarteItemList): the box's font size, and the pop-up
+	/// handling of a box over the grid. The font size is read and set on the box's own font; the pop-up handling
+	/// has no body in this tree yet and refuses until written from its callers.
+	/// </summary>
+	internal static class ekarte_cale_class
+	{
+		internal static int get_font_size(TextBox tbx)
+		{
+			return (int)Math.Round(tbx.Font.Size);
+		}
+
+		internal static void set_font_size(TextBox tbx, int size)
+		{
+			tbx.Font = new Font(tbx.Font.FontFamily, size, tbx.Font.Style);
+		}
+
+		// UserCtrlEkarteItemList.cs:1012 (the box shown where the grid was clicked)
+		internal static void Handle(TextBox tbx, Point location)
+		{
+			throw new NotSupportedException("ekarte_cale_class.Handle");
+		}
+
+		// UserCtrlEkarteItemList.cs:948,1023
+		internal static void UNHandle(TextBox tbx)
+		{
+			throw new NotSupportedException("ekarte_cale_class.UNHandle");
+		}
+
+		// UserCtrlEkarteItemList.cs:1047 (where the grid was clicked)
+		internal static Point GetLocation()
+		{
+			throw new NotSupportedException("ekarte_cale_class.GetLocation");
+		}
+	}
+}
