@@ -615,8 +615,8 @@ namespace EvviZo
 			return Versioned.IsNumeric(text);
 		}
 
-		// .5.Designer.cs:91-292, .5.cs:569,603, .7.cs:708, .8.cs:604 (the number an entry holds, after wos)
-		private int kyd(string text)
+		// .5.Designer.cs:91-292, .5.cs:569,603, .7.cs:708, .8.cs:604, w/ae.2.Designer.cs:229 (the number an entry holds, after wos)
+		internal int kyd(string text)
 		{
 			return Versioned.IsNumeric(text) ? Conversions.ToInteger(text) : 0;
 		}

@@ -2,7 +2,7 @@ namespace g
 {
     internal sealed partial class kk
     {
-        private static readonly object trw = new byte[751588];
+        private static readonly object trw = new byte[751620];
 
         private static readonly object trx = System.Text.Encoding.Unicode;
 
@@ -12741,7 +12741,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 645796, 32);
         }
 
-        internal static object acfp()
+        internal static string acfp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 645828, 32);
         }
@@ -13996,7 +13996,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 653828, 32);
         }
 
-        internal static object afdj()
+        internal static string afdj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 653860, 32);
         }
@@ -17056,17 +17056,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 673412, 32);
         }
 
-        internal static object aleb()
+        internal static string aleb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 673444, 32);
         }
 
-        internal static object alec()
+        internal static string alec()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 673476, 32);
         }
 
-        internal static object aled()
+        internal static string aled()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 673508, 32);
         }
@@ -28001,12 +28001,12 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 743460, 32);
         }
 
-        internal static object aeap()
+        internal static string aeap()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 743492, 32);
         }
 
-        internal static object aefo()
+        internal static string aefo()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 743524, 32);
         }
@@ -28146,7 +28146,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 744388, 32);
         }
 
-        internal static object auog()
+        internal static string auog()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 744420, 32);
         }
@@ -29264,6 +29264,11 @@ namespace g
         internal static object g12ah()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751556, 32);
+        }
+
+        internal static object g11ad()
+        {
+            return ((System.Text.Encoding)trx).GetString((byte[])trw, 751588, 32);
         }
     }
 }

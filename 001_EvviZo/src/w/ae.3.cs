@@ -438,7 +438,7 @@ namespace w
                     salesRow = hvj.Tables[ac.TBL_SALES].Copy().Rows[0];
                     command.CommandText = global::a.ab.Forms.MDIParentStart.childFormCustInfo.F(salesRow) + (string)Res.algc();
                     recordId = Conversions.ToInteger(command.ExecuteScalar());
-                    command.CommandText = global::a.ab.Forms.MDIParentStart.childFormCustInfo.g(recordId, hvk);
+                    command.CommandText = global::a.ab.Forms.MDIParentStart.childFormCustInfo.GetSalesRecordSql(recordId, hvk);
                     command.ExecuteNonQuery();
                     saleTime = DateAndTime.Now;
                     saleTime = saleTime.AddMinutes(1.0);

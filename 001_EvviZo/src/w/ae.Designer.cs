@@ -1,6 +1,5 @@
 using System;
 using EvviZo;
-using Peaks.Common;
 using System.Data;
 using System.Data.SqlClient;
 using System.Collections.Generic;

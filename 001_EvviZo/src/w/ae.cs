@@ -452,7 +452,7 @@ namespace w
 			
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.Windows.Forms.MouseEventHandler handler = new System.Windows.Forms.MouseEventHandler(D);
+				System.Windows.Forms.MouseEventHandler handler = new System.Windows.Forms.MouseEventHandler(w_MouseClick);
 				
 				if (hvi != null) {
 					hvi.MouseClick -= handler;
@@ -536,11 +536,11 @@ namespace w
 			hxy = false;
 			hxz = 250;
 			hya = 350;
-			hyb = global::g.kk.zkq();
-			hyc = global::g.kk.zkr();
+			hyb = (string)global::g.kk.zkq();
+			hyc = (string)global::g.kk.zkr();
 			hyd = global::g.kk.zks();
-			hye = global::g.kk.zkt();
-			hyf = global::g.kk.ashk();
+			hye = (string)global::g.kk.zkt();
+			hyf = (string)global::g.kk.ashk();
 			hyg = System.Drawing.Color.FromArgb(255, 230, 255);
 			hyh = System.Drawing.Color.FromArgb(238, 255, 238);
 			hyi = System.Drawing.Color.FromArgb(240, 240, 255);
@@ -585,7 +585,7 @@ namespace w
 		/// </summary>
 		private void x(object sender, System.EventArgs e)
 		{
-			if (System.Windows.Forms.MessageBox.Show(global::g.kk.auog(), global::g.kk.aeap(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Asterisk, System.Windows.Forms.MessageBoxDefaultButton.Button2) != System.Windows.Forms.DialogResult.Yes)
+			if (System.Windows.Forms.MessageBox.Show((string)global::g.kk.auog(), (string)global::g.kk.aeap(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Asterisk, System.Windows.Forms.MessageBoxDefaultButton.Button2) != System.Windows.Forms.DialogResult.Yes)
 			{
 				return;
 			}
@@ -604,7 +604,7 @@ namespace w
 			{
 				cn.Open();
 				System.Data.SqlClient.SqlCommand cm = cn.CreateCommand();
-				cm.CommandText = global::g.kk.yxz() + ac.TBL_SALES + global::g.kk.zia() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[global::g.kk.zhz()]) + global::g.kk.auof();
+				cm.CommandText = global::g.kk.yxz() + ac.TBL_SALES + global::g.kk.zia() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.zhz()]) + global::g.kk.auof();
 				functionReturnValue = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(cm.ExecuteScalar()) > 0;
 			}
 			return functionReturnValue;
@@ -620,16 +620,16 @@ namespace w
 			bool functionReturnValue = false;
 			try
 			{
-				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.aefo()]) != 0)
+				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[(string)global::g.kk.aefo()]) != 0)
 				{
 					functionReturnValue = true;
 				}
 				
-				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(hvk[global::g.kk.afdj()]))
+				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(hvk[(string)global::g.kk.afdj()]))
 				{
 					// Substring(0, 1) throws on an empty value; the catch then reports it and
 					// stops the later checks.
-					string firstChar = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[global::g.kk.acfp()]).Substring(0, 1);
+					string firstChar = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.acfp()]).Substring(0, 1);
 					if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhg(), false) == 0 ||
 						Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhi(), false) == 0 ||
 						Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhh(), false) == 0)
@@ -640,9 +640,9 @@ namespace w
 				
 				if (ag.q())
 				{
-					decimal precent = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[global::g.kk.aleb()]);
-					decimal value = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[global::g.kk.alec()]);
-					decimal percentValue = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[global::g.kk.aled()]);
+					decimal precent = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.aleb()]);
+					decimal value = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.alec()]);
+					decimal percentValue = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.aled()]);
 					// The non-short-circuit | evaluates all three comparisons; any non-zero amount
 					// counts.
 					if (decimal.Compare(precent, 0) != 0 | decimal.Compare(value, 0) != 0 | decimal.Compare(percentValue, 0) != 0)
@@ -699,12 +699,12 @@ namespace w
 					functionReturnValue = ag.GetTaxType();
 					foreach (System.Data.DataRow dr in hvl.Rows)
 					{
-						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[global::g.kk.zij()]))
+						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[(string)global::g.kk.zij()]))
 						{
 							decimal taxRate = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[global::g.kk.ahvr()]);
 							if (decimal.Compare(taxRate, 0) > 0)
 							{
-								decimal taxAmt = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[global::g.kk.zii()]);
+								decimal taxAmt = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[(string)global::g.kk.zii()]);
 								// The first taxable line with a positive rate alone decides the
 								// result; the break stops the scan there. A line whose amount
 								// equals its rate column is read as in-tax, any other value as
@@ -763,13 +763,13 @@ namespace w
 					decimal taxFree = 0;
 					foreach (System.Data.DataRow dr in hvl.Rows)
 					{
-						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[global::g.kk.zij()]))
+						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[(string)global::g.kk.zij()]))
 						{
-							taxIn = decimal.Add(taxIn, Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[global::g.kk.zii()]));
+							taxIn = decimal.Add(taxIn, Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[(string)global::g.kk.zii()]));
 						}
 						else
 						{
-							taxFree = decimal.Add(taxFree, Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[global::g.kk.zii()]));
+							taxFree = decimal.Add(taxFree, Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(dr[(string)global::g.kk.zii()]));
 						}
 					}
 					
@@ -850,8 +850,8 @@ namespace w
 			try
 			{
 				int transKindOfOut = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.abrv()]);
-				int saleSeq = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.zhz()]);
-				string saleNo = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[global::g.kk.zib()]);
+				int saleSeq = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[(string)global::g.kk.zhz()]);
+				string saleNo = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.zib()]);
 				
 				using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.Q))
 				{
@@ -906,7 +906,7 @@ namespace w
 						
 						case ag.TaxType.Free:
 						case ag.TaxType.OutTax:
-							functionReturnValue = w(percent);
+							functionReturnValue = CalcOutTaxShare(percent);
 							break;
 					}
 				}

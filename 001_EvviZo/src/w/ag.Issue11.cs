@@ -57,5 +57,14 @@ namespace w
 		internal static string const_RenewaAaaBbbMikanNuri { get { throw new System.NotSupportedException("w.ag.const_RenewaAaaBbbMikanNuri"); } }
 		internal static string const_Shiwake7Exe { get { throw new System.NotSupportedException("w.ag.const_Shiwake7Exe"); } }
 		internal static string const_Shiwake7ParamConn { get { throw new System.NotSupportedException("w.ag.const_Shiwake7ParamConn"); } }
+
+		// w/ae.2.cs:28 (the special order view the sales entry reads)
+		internal static string SPECIAL_ORDER_VIEW { get { throw new System.NotSupportedException("w.ag.SPECIAL_ORDER_VIEW"); } }
+
+		// w/ae.cs:641 (a setting checked before the sale is loaded)
+		internal static bool q()
+		{
+			throw new System.NotSupportedException("w.ag.q");
+		}
 	}
 }

@@ -65,5 +65,17 @@ namespace w
 		{
 			return EvviZo.FormAccount.woo(tax);
 		}
+
+		// w/ae.3.cs:486-487 (the key of a record written by the command)
+		internal static string a(System.Data.SqlClient.SqlCommand command, int id)
+		{
+			throw new NotSupportedException("w.e.a(SqlCommand, int)");
+		}
+
+		// w/ae.3.cs:490 (are the keys still free)
+		internal static bool rqu(System.Collections.Generic.List<string> keys)
+		{
+			throw new NotSupportedException("w.e.rqu(List<string>)");
+		}
 	}
 }

@@ -34,5 +34,8 @@ namespace App.Settings
         internal static readonly string EstimateTable = Conversions.ToString(ResourceStrings.g11ab());
 
         internal static readonly string SettingTable = Conversions.ToString(ResourceStrings.g11ac());
+
+        // w/ae.3.cs:473 (a hidden part of the sales entry's record key)
+        internal static readonly string ub = Conversions.ToString(ResourceStrings.g11ad());
     }
 }
