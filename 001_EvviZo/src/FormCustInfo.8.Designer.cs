@@ -147,7 +147,7 @@ namespace EvviZo
                 int specNo;
                 command.CommandText = F(row) + (string)global::g.kk.algc();
                 specNo = Conversions.ToInteger(command.ExecuteScalar());
-                command.CommandText = this.g(specNo, row);
+                command.CommandText = this.GetSalesRecordSql(specNo, row);
                 command.ExecuteNonQuery();
                 string specKey = global::w.e.a(command, specNo);
                 var specKeys = new List<string> { specKey };

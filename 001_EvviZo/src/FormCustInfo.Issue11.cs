@@ -3,7 +3,7 @@ using System.Data;
 
 namespace EvviZo
 {
-	// The SQL the sales entry (w/ae.3.cs:439-441) has the customer screen build for a sale. F(row) is written in
+	// The SQL the sales entry (w/ae.3.cs:439-441) and InsertSpec (FormCustInfo.8.Designer.cs:148-150) build for a sale. F(row) is written in
 	// FormCustInfo___.cs, which is left out of the build until its column index table comes in (drop this copy
 	// then); the other (g there) has no body in this tree. Both refuse until written from their callers.
 	public partial class FormCustInfo
