@@ -8,6 +8,7 @@ using System.Data;
 using System.Drawing;
 using System.Drawing.Printing;
 using System.Windows.Forms;
+using EstimateDisplay = EvviZo.DialogEstimate;
 using w;
 
 namespace EvviZo
