@@ -22,7 +22,7 @@ namespace EvviZo
         {
             try
             {
-                var Pstream = new StreamWriter(Pfilename, false, System.Text.Encoding.GetEncoding(kk.zcx()));
+                var Pstream = new StreamWriter(Pfilename, false, System.Text.Encoding.GetEncoding((string)kk.zcx()));
                 try
                 {
                     Pstream.Write(kk.aerd());
@@ -49,7 +49,7 @@ namespace EvviZo
                         }
                         catch (Exception ex)
                         {
-                            var msg = kk.aero() + kk.zcy() + Conversions.ToString(cnt + 1) + kk.ypq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
+                            var msg = (string)kk.aero() + kk.zcy() + Conversions.ToString(cnt + 1) + kk.ypq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
                             wi(msg);
                         }
                         Pstream.Write(kk.ypq());
@@ -78,7 +78,7 @@ namespace EvviZo
         {
             try
             {
-                var Pstream = new StreamWriter(filename, false, System.Text.Encoding.GetEncoding(kk.zcx()));
+                var Pstream = new StreamWriter(filename, false, System.Text.Encoding.GetEncoding((string)kk.zcx()));
                 try
                 {
                     Pstream.Write(kk.aerd());
@@ -105,7 +105,7 @@ namespace EvviZo
                         }
                         catch (Exception ex)
                         {
-                            var msg = kk.aerk() + kk.zcy() + Conversions.ToString(cnt + 1) + kk.ypq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
+                            var msg = (string)kk.aerk() + kk.zcy() + Conversions.ToString(cnt + 1) + kk.ypq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
                             wi(msg);
                         }
                         Pstream.Write(kk.ypq());
@@ -144,7 +144,7 @@ namespace EvviZo
             }
         }
 
-        private void w(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintReport_w(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -154,7 +154,7 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = w(filename, PRT_sett);
+            var c1r = BuildReport_w(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
@@ -228,7 +228,7 @@ namespace EvviZo
                 global::w.e.ShowNotice(kk.aeqd());
         }
 
-        private void g(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintReport_g(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -238,7 +238,7 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = g(filename, PRT_sett);
+            var c1r = BuildReport_g(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
@@ -397,7 +397,7 @@ namespace EvviZo
                 global::w.e.ShowNotice(kk.aeoh());
         }
 
-        private void e(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintReport_e(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -428,7 +428,7 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = e(filename, PRT_sett);
+            var c1r = BuildReport_e(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
@@ -490,8 +490,8 @@ namespace EvviZo
                 return;
             }
 
-            var msg = kk.aelj();
-            var result = MessageBox.Show(msg, kk.aelk(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk);
+            var msg = (string)kk.aelj();
+            var result = MessageBox.Show(msg, (string)kk.aelk(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk);
             if (result == DialogResult.Yes)
             {
                 xcp();

@@ -174,5 +174,122 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormSpreadsheet.M");
 		}
+
+		// .4.Designer.cs:157 (PrintReport_w; the piece names it w, which the namespace w hides)
+		private C1.C1Report.C1Report BuildReport_w(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.BuildReport_w");
+		}
+
+		// .4.Designer.cs:178
+		private C1.C1Report.C1Report rde(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rde");
+		}
+
+		// .4.Designer.cs:199
+		private C1.C1Report.C1Report x(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.x");
+		}
+
+		// .4.Designer.cs:220
+		private C1.C1Report.C1Report c(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.c");
+		}
+
+		// .4.Designer.cs:241 (PrintReport_g; the piece names it g, which the namespace g hides)
+		private C1.C1Report.C1Report BuildReport_g(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.BuildReport_g");
+		}
+
+		// .4.Designer.cs:262
+		private C1.C1Report.C1Report F(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.F");
+		}
+
+		// .4.Designer.cs:283
+		private C1.C1Report.C1Report b(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.b");
+		}
+
+		// .4.Designer.cs:306
+		private C1.C1Report.C1Report a(string filename, DialogPrintSettingSpreadSheet setting, int printType)
+		{
+			throw new NotSupportedException("FormSpreadsheet.a");
+		}
+
+		// .4.Designer.cs:327
+		private System.Collections.Generic.List<C1.C1Report.C1Report> xde(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.xde");
+		}
+
+		// .4.Designer.cs:358
+		private System.Collections.Generic.List<C1.C1Report.C1Report> xdf(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.xdf");
+		}
+
+		// .4.Designer.cs:389
+		private C1.C1Report.C1Report rgk(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.rgk");
+		}
+
+		// .4.Designer.cs:410
+		private C1.C1Report.C1Report W(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.W");
+		}
+
+		// .4.Designer.cs:431 (the piece names it e, which the type w.e hides)
+		private C1.C1Report.C1Report BuildReport_e(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.BuildReport_e");
+		}
+
+		// .4.Designer.cs:452
+		private C1.C1Report.C1Report v(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.v");
+		}
+
+		// .4.Designer.cs:475
+		private C1.C1Report.C1Report G(string filename, DialogPrintSettingSpreadSheet setting)
+		{
+			throw new NotSupportedException("FormSpreadsheet.G");
+		}
+
+		// .4.Designer.cs:337,368 ... (prints the report with the setting and margins)
+		private bool a(DialogPrintSettingSpreadSheet setting, C1.C1Report.C1Report report, double top, double bottom)
+		{
+			throw new NotSupportedException("FormSpreadsheet.a");
+		}
+
+		// .4.Designer.cs:497
+		private void xcp()
+		{
+			throw new NotSupportedException("FormSpreadsheet.xcp");
+		}
+
+		// .4.Designer.cs:137,143: the print setting dialog kept through the proxy the piece names lg, as the other
+		// short-named fields are (rcy is _frm_prtsetting).
+		internal class lg
+		{
+			internal static DialogPrintSettingSpreadSheet bbsi(FormSpreadsheet form)
+			{
+				return form.rcy;
+			}
+
+			internal static void υ(FormSpreadsheet form, DialogPrintSettingSpreadSheet value)
+			{
+				form.rcy = value;
+			}
+		}
 	}
 }
