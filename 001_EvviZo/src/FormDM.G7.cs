@@ -11,10 +11,11 @@ namespace EvviZo
 	// controls of FormDM.Designer.cs (InitializeComponent).
 	public partial class FormDM
 	{
-		// 印刷設定ダイアログの「印刷」から呼ばれる。DM の帳票を組んで印刷する処理 (PrintReport:
-		// FormDM.8.Designer.cs) は DM のロジック片と一緒に入るまで待つ。
+		// 印刷設定ダイアログの「印刷」から呼ばれる。PrintReport (FormDM.8.Designer.cs) は組まれた帳票を印刷する
+		// だけで、DM の帳票を組んでそれを呼ぶ処理はこのツリーにないため、書かれるまでは拒否する。
 		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
 		{
+			throw new NotSupportedException("FormDM.DialogPrintSettingDm_End");
 		}
 
 
