@@ -69,13 +69,6 @@ namespace w
 			throw new NotSupportedException("rqu");
 		}
 
-		// The insurance record export of a pet (E.4.cs holds it; while E.4.cs is left out of the
-		// build this stands in, and goes when E.4.cs joins).
-		internal static bool a(int pet_id, int hoken_mode)
-		{
-			throw new NotSupportedException("a(int, int)");
-		}
-
 		// The CR link (ag.xis) for every karte added at once, as FormCustInfo sends one (xfb).
 		internal static void a(List<string> karte_nos)
 		{
