@@ -3,16 +3,10 @@ using System.Data;
 
 namespace EvviZo
 {
-	// The SQL the sales entry (w/ae.3.cs:439-441) and InsertSpec (FormCustInfo.8.Designer.cs:148-150) build for a sale. F(row) is written in
-	// FormCustInfo___.cs, which is left out of the build until its column index table comes in (drop this copy
-	// then); the other (g there) has no body in this tree. Both refuse until written from their callers.
+	// The second SQL the sales entry (w/ae.3.cs:441) and InsertSpec (FormCustInfo.8.Designer.cs:150) build for a sale, after
+	// F(row) of FormCustInfo___.cs; it has no body in this tree and refuses until written from its callers.
 	public partial class FormCustInfo
 	{
-		internal string F(DataRow salesRow)
-		{
-			throw new NotSupportedException("FormCustInfo.F");
-		}
-
 		// The piece names it g, which the namespace g hides in this class.
 		internal string GetSalesRecordSql(int recordId, DataRow salesRow)
 		{
