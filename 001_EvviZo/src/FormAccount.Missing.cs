@@ -8,7 +8,9 @@ namespace EvviZo
 	{
 		// Members the pieces call that no piece of the class holds; each names its callers (and, for a
 		// handler, the control of FormAccount.Designer.cs it is wired to). Until their bodies are written
-		// from the callers they refuse, as FormConsultHistory.Missing.cs does.
+		// from the callers they refuse, as FormConsultHistory.Missing.cs does. The open/close labels of the
+		// deposit and payment edits show and hide their edit panels (BillingForm names them
+		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
 
 		// .4.Designer.cs:76 (_btn_do_last_diag_anicom_ipet Click)
 		private void vo(object sender, EventArgs e)
@@ -85,7 +87,7 @@ namespace EvviZo
 		// .4.Designer.cs:1085 (_lbl_multi_close_paymentedit Click)
 		private void Kw(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kw");
+			_pnl_multi_payment_edit.Visible = false;
 		}
 
 		// .4.Designer.cs:1124 (_rbtn_multi_payment_creditcardall CheckedChanged)
@@ -109,13 +111,13 @@ namespace EvviZo
 		// .4.Designer.cs:1252 (_lbl_multi_open_depositedit Click)
 		private void qm(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.qm");
+			_pnl_multi_deposit_edit.Visible = true;
 		}
 
 		// .4.Designer.cs:1319 (_lbl_multi_close_depositedit Click)
 		private void qP(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.qP");
+			_pnl_multi_deposit_edit.Visible = false;
 		}
 
 		// .4.Designer.cs:1372 (_rbtn_multi_deposit_payoff CheckedChanged)
@@ -163,7 +165,7 @@ namespace EvviZo
 		// .4.cs:218 (_lbl_multi_open_paymentedit Click)
 		private void Ka(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Ka");
+			_pnl_multi_payment_edit.Visible = true;
 		}
 
 		// .4.cs:294 (_btn_multi_next_prev Click)
@@ -181,25 +183,25 @@ namespace EvviZo
 		// .4.cs:398 (_lbl_open_depositedit Click)
 		private void G9(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.G9");
+			_pnl_deposit_edit.Visible = true;
 		}
 
 		// .4.cs:422 (_lbl_close_depositedit Click)
 		private void Gx(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Gx");
+			_pnl_deposit_edit.Visible = false;
 		}
 
 		// .4.cs:446 (_lbl_open_paymentedit Click)
 		private void zu(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.zu");
+			_pnl_payment_edit.Visible = true;
 		}
 
 		// .4.cs:470 (_lbl_close_paymentedit Click)
 		private void zm(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.zm");
+			_pnl_payment_edit.Visible = false;
 		}
 
 		// .4.cs:664 (_cbbx_specselect_edit_disp SelectedIndexChanged)
