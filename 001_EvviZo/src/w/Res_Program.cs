@@ -1,0 +1,13 @@
+using System;
+
+namespace w
+{
+	/// <summary>
+	/// The readable table of the comparison operator of the visit date condition that w/e.2.cs (the customer display and the
+	/// reminder/coupon texts) reads. Their text is not in this tree; they refuse until written from their callers.
+	/// </summary>
+	internal static class Res_Program
+	{
+		internal static string 부등호e { get { throw new NotSupportedException("Res_Program.부등호e"); } }
+	}
+}
