@@ -275,3 +275,51 @@ CREATE TABLE TBL_FRIEND (
 CREATE TABLE TBL_SPEC_LOCK (
     SIYOSYO_NICKNAME nvarchar(50) COLLATE NOCASE
 );
+
+-- 狂犬病予防 製品名マスタ (DialogPvntKyokenProductName)
+CREATE TABLE PvntKyoken_ProductName (
+    ID_ProductName INTEGER PRIMARY KEY,
+    ProductName nvarchar(100) COLLATE NOCASE,
+    Seq int
+);
+
+-- 抗体検査コメント (DialogPvntPrtAntibodyTestCo)
+CREATE TABLE MST_PVNT_PRT_ABT_CO (
+    blocking_abt INTEGER PRIMARY KEY,
+    abt_lang_code nvarchar(100) COLLATE NOCASE,
+    abotype nvarchar(100) COLLATE NOCASE,
+    abt_nr int
+);
+
+-- 診察券の既定値と設定 (FormHospCard: AutoConfig.MST_ID_HOSP_CARD / MST_ID_HOSP_SETTING, com_val of SQLMstBackup)
+CREATE TABLE MST_ID_HOSP_CARD (
+    com_val nvarchar(50) COLLATE NOCASE
+);
+CREATE TABLE MST_ID_HOSP_SETTING (
+    com_val nvarchar(50) COLLATE NOCASE
+);
+
+-- 動画マスタ (FormMoviePath; the column as EvviZo's GetMoviePath reads it)
+CREATE TABLE MST_MOVIE (
+    MOVIE_PATH nvarchar(260) COLLATE NOCASE
+);
+
+-- DMコメントマスタ (FormDmComment; EvviZo reads it by ID)
+CREATE TABLE MST_DM_COMMENT (
+    ID int
+);
+
+-- 動物種類マスタ (DialogKensaUser lists its kinds; EvviZo orders it by SNO)
+CREATE TABLE MST_PET_KIND (
+    SNO int
+);
+
+-- ストアドプロシージャ (the stand-in keeps each as a row name, params, body; DialogEtcOption:
+-- EXEC [SP_MST_SYSTEM_SELECT] <table>, EXEC SP_MST_SYSTEM_UPDATE <table>,N'<etc_option>')
+CREATE TABLE IF NOT EXISTS _procedures (
+    name nvarchar(128) COLLATE NOCASE,
+    params nvarchar(400) COLLATE NOCASE,
+    body nvarchar(4000) COLLATE NOCASE
+);
+INSERT INTO _procedures (name, params, body) VALUES ('SP_MST_SYSTEM_SELECT', '@table', 'SELECT * FROM MST_SYSTEM');
+INSERT INTO _procedures (name, params, body) VALUES ('SP_MST_SYSTEM_UPDATE', '@table, @etc_option', 'UPDATE MST_SYSTEM SET etc_option = @etc_option');

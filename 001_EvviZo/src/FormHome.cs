@@ -1043,8 +1043,12 @@ namespace EvviZo
             Process.Start("mailto:" + this.lbl_mail.Text);
         }
 
+        // カードリーダーでカードを読む
         private void pbx_tcard_Click(object sender, EventArgs e)
         {
+            this.EraseBaloon();
+            DialogTCardRead read = new DialogTCardRead();
+            read.ShowDialog(this);
         }
 
         private void btn_close_Click(object sender, EventArgs e)

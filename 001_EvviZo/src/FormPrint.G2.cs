@@ -202,7 +202,7 @@ namespace EvviZo
 
         private void rbtn_orientation_CheckedChanged(object sender, EventArgs e)
         {
-            if (!((RadioButton)sender).Checked)
+            if (!((RadioButton)sender).Checked || this.m_printdoc == null)
             {
                 return;
             }
@@ -215,7 +215,7 @@ namespace EvviZo
 
         private void rbtn_color_CheckedChanged(object sender, EventArgs e)
         {
-            if (!((RadioButton)sender).Checked)
+            if (!((RadioButton)sender).Checked || this.m_printdoc == null)
             {
                 return;
             }

@@ -25,6 +25,13 @@ Partial Class DialogPvntPrtStyle
         End Sub
     End Class
 
+    ''' <summary>
+    ''' 発行位置のプレビュー: 右からの値だけ左へ、上からの値だけ下へ動かす
+    ''' </summary>
+    Private Sub updown_ValueChanged(sender As Object, e As EventArgs) Handles updown_x.ValueChanged, updown_y.ValueChanged
+        pnl_pos_preview.Location = New Point(7 - CInt(updown_x.Value), 8 + CInt(updown_y.Value))
+    End Sub
+
 #Region "定数"
 
     '次のコントロールへ

@@ -38,6 +38,14 @@ Partial Public Class DialogPvntVaccineAddEdit
     End Class
 
     ''' <summary>
+    ''' 料金番号が変わったら料金名と金額を表示し直す
+    ''' </summary>
+    Private Sub tbx_ryokin_no_TextChanged(sender As Object, e As EventArgs) Handles tbx_ryokin_no.TextChanged
+        Initialize_RecodLabel_Ryokin()
+        W.W.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
+    End Sub
+
+    ''' <summary>
     ''' 入力を表に書き込んで閉じる。追加では末尾に行を加える (ID は負の仮番号、並び順は最後)。
     ''' </summary>
     Private Sub Save_Data()

@@ -49,7 +49,8 @@ Public Class DialogSpecDiagCategoryAddEdit
       newRow("category_no") = If(IsDBNull(max_no), 0, CInt(max_no)) + 1
       newRow("category_name") = Me.tbx_category_name.Text
       newRow("sort_no") = Me.dt_diag_category.Rows.Count + 1
-      If Me.category_diagtype = FormSpecDiagnosis.DIAG_TYPE.Anicom Then
+      ' The list reads an Anicom number for every category (for a general one, its own number).
+      If Me.dt_diag_category.Columns.Contains("anicom_category_no") Then
         newRow("anicom_category_no") = newRow("category_no")
       End If
       Me.dt_diag_category.Rows.Add(newRow)

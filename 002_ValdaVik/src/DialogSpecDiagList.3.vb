@@ -12,7 +12,9 @@ Partial Class DialogSpecDiagList
             table_name = MST_DIAG_NAME_ANICOM
         End If
 
-        Using da As New SqlClient.SqlDataAdapter("SELECT * FROM " & table_category, W.DB_ConnectString)
+        ' The list reads the Anicom category number of every category; a general category is its own.
+        Dim anicom_no As String = If(m_DiagTypu = FormSpecDiagnosis.DIAG_TYPE.Anicom, "", ", category_no AS anicom_category_no")
+        Using da As New SqlClient.SqlDataAdapter("SELECT *" & anicom_no & " FROM " & table_category, W.DB_ConnectString)
             da.Fill(m_dtCategory)
         End Using
         Using da As New SqlClient.SqlDataAdapter("SELECT * FROM " & table_name, W.DB_ConnectString)

@@ -77,4 +77,12 @@ Public Class DropDownItemFormatAdd
     Private Sub color_adjust(ByVal sender As Object, ByVal e As System.EventArgs)
         CType(sender, Label).BackColor = Me.BackColor
     End Sub
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If Me.Height < wd Then
+            Me.Size = New Size(Me.Width, Me.Height + ht)
+            Me.Refresh()
+        Else
+            Timer1.Enabled = False
+        End If
+    End Sub
 End Class

@@ -115,4 +115,13 @@ Public Class DropDownItemKensa
         Me.Close()
     End Sub
 
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If Me.Height < img_h Then
+            Me.Size = New System.Drawing.Size(Me.Width, Me.Height + step_)
+            Me.Refresh()
+        Else
+            Timer1.Enabled = False
+        End If
+    End Sub
+
 End Class

@@ -176,7 +176,6 @@ Partial Public Class FormDmPostCard
         '
         'rbtn_postpaid_org
         '
-        Me.rbtn_postpaid_org.Checked = True
         Me.rbtn_postpaid_org.Location = New System.Drawing.Point(21, 59)
         Me.rbtn_postpaid_org.Name = "rbtn_postpaid_org"
         Me.rbtn_postpaid_org.Size = New System.Drawing.Size(141, 19)
@@ -187,7 +186,6 @@ Partial Public Class FormDmPostCard
         '
         'rbtn_postpaid_4
         '
-        Me.rbtn_postpaid_4.Checked = True
         Me.rbtn_postpaid_4.Location = New System.Drawing.Point(98, 40)
         Me.rbtn_postpaid_4.Name = "rbtn_postpaid_4"
         Me.rbtn_postpaid_4.Size = New System.Drawing.Size(70, 19)
@@ -198,7 +196,6 @@ Partial Public Class FormDmPostCard
         '
         'rbtn_postpaid_3
         '
-        Me.rbtn_postpaid_3.Checked = True
         Me.rbtn_postpaid_3.Location = New System.Drawing.Point(21, 40)
         Me.rbtn_postpaid_3.Name = "rbtn_postpaid_3"
         Me.rbtn_postpaid_3.Size = New System.Drawing.Size(70, 19)
@@ -209,7 +206,6 @@ Partial Public Class FormDmPostCard
         '
         'rbtn_postpaid_2
         '
-        Me.rbtn_postpaid_2.Checked = True
         Me.rbtn_postpaid_2.Location = New System.Drawing.Point(98, 21)
         Me.rbtn_postpaid_2.Name = "rbtn_postpaid_2"
         Me.rbtn_postpaid_2.Size = New System.Drawing.Size(70, 19)
@@ -220,7 +216,6 @@ Partial Public Class FormDmPostCard
         '
         'rbtn_postpaid_1
         '
-        Me.rbtn_postpaid_1.Checked = True
         Me.rbtn_postpaid_1.Location = New System.Drawing.Point(21, 21)
         Me.rbtn_postpaid_1.Name = "rbtn_postpaid_1"
         Me.rbtn_postpaid_1.Size = New System.Drawing.Size(70, 19)

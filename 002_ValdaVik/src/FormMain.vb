@@ -524,7 +524,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' システムパスワードの設定
     ''' </summary>
-    Private Sub btn_general_pw_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_security_pw.Click
+    Private Sub btn_general_pw_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_security_pw.Click, btn_general_pw.Click
 
         If (New FormGeneralPw).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 

@@ -73,7 +73,7 @@ Partial Public Class FormPrint
 #End Region
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponent() Handles m_printdoc.PrintPage
+    Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.btn_preview = New System.Windows.Forms.Button()
         Me.btn_print = New System.Windows.Forms.Button()

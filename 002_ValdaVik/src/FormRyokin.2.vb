@@ -61,7 +61,8 @@ End Class
     Public Shadows Function ShowDialog(Optional ByVal owner As System.Windows.Forms.Form = Nothing) As Result
         ' Shadows rather than Overrides, so this Result-returning version is used only when called
         ' through a FormRyokin reference.
-        Return CType(MyBase.ShowDialog(owner), Result)
+        MyBase.ShowDialog(owner)
+        Return _return_value
     End Function
 
     'フォームロード

@@ -571,7 +571,7 @@ namespace C1.Win.C1FlexGrid
 		}
 
 		// ---- selection ----
-		public int Row { get { return _row; } set { Select(value, _col < 0 ? Cols.Fixed : _col); } }
+		public int Row { get { return _row; } set { if (value < 0) _cursorCleared = false; Select(value, _col < 0 ? Cols.Fixed : _col); } }
 		public int Col { get { return _col; } set { Select(_row < 0 ? Rows.Fixed : _row, value); } }
 		public int RowSel { get { return _rowSel; } set { SelectRange(_row, _col, value, _colSel); } }
 		public int ColSel { get { return _colSel; } set { SelectRange(_row, _col, _rowSel, value); } }

@@ -1,9 +1,12 @@
-' Test fixture: starts the SQL Server stand-in (stubs/SqlServer) on a free port with a fresh data folder,
+' Test fixture: starts the SQL Server stand-in (stubs/SqlServer) with a fresh data folder for each test class,
 ' points SQLSERVER at it (read by the Peaks.Common64 stand-in) and stops it when the test class is done.
+' The port, free when the first class starts, stays the same for the whole run, because the program builds its
+' connection string once (W.ClsConst) and keeps it.
 Public NotInheritable Class SqlServerFixture
     Implements IDisposable
 
     Private ReadOnly server As System.Diagnostics.Process
+    Private Shared runPort As Integer
 
     Public ReadOnly Property Root As String
     Public ReadOnly Property DataDir As String
@@ -22,10 +25,13 @@ Public NotInheritable Class SqlServerFixture
             If dll Is Nothing AndAlso System.IO.File.Exists(candidate) Then dll = candidate
         Next
         If dll Is Nothing Then Throw New System.IO.FileNotFoundException("stubs/SqlServer is not built")
-        Dim probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Port = CType(probe.LocalEndpoint, System.Net.IPEndPoint).Port
-        probe.Stop()
+        If runPort = 0 Then
+            Dim probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+            probe.Start()
+            runPort = CType(probe.LocalEndpoint, System.Net.IPEndPoint).Port
+            probe.Stop()
+        End If
+        Port = runPort
         DataDir = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "sqlserver-" & Guid.NewGuid().ToString("N"))
         System.IO.Directory.CreateDirectory(DataDir)
         Dim info As New System.Diagnostics.ProcessStartInfo("dotnet",

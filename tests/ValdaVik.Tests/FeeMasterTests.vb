@@ -1,0 +1,284 @@
+Imports C1.Win.C1FlexGrid
+Imports ValdaVik
+
+''' <summary>
+''' Issue 15: the fee master, fee sets, diagnosis names, accounting and record print settings,
+''' each opened from its FormMain screen the way the button handler opens it, against the SQL stand-in.
+''' </summary>
+Public Class FeeMasterTests
+    Implements IClassFixture(Of SqlServerFixture)
+
+    Public Sub New(server As SqlServerFixture)
+    End Sub
+
+    Private Shared Function Column(sql As String) As String()
+        Return Rows(sql).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
+    End Function
+
+    Private Shared Function GridRows(grid As C1FlexGrid) As Integer
+        Return grid.Rows.Count - grid.Rows.Fixed
+    End Function
+
+    <Fact>
+    Public Sub SpecEtc_CreditCards_AddDeleteAndSave()
+        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING; DELETE FROM MST_CREDITCARD")
+        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, use_creditcard_info) VALUES (1, 0)")
+        Exec("INSERT INTO MST_CREDITCARD (credit_card_name, is_visible, seq) VALUES ('VISA', 1, 1), ('JCB', 1, 2)")
+        Dim listed As Integer
+        Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecEtc)(
+                Sub(f)
+                    WhenShown(Of DialogSpecEtcCreditCard)(
+                        Sub(d)
+                            Dim grid = Ctl(Of C1FlexGrid)(d, "c1fg_creditcard")
+                            listed = GridRows(grid)
+                            WhenShown(Of DialogSpecEtcCreditCardAddEdit)(
+                                Sub(a)
+                                    Ctl(Of TextBox)(a, "tbx_name").Text = "AMEX"
+                                    Press(a, "btn_ok")
+                                End Sub)
+                            Press(d, "btn_add_item")
+                            grid.Row = grid.Rows.Fixed
+                            Press(d, "btn_delete_item")
+                            Ctl(Of CheckBox)(d, "cbx_is_use_creditcard").Checked = True
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_creditcard")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Assert.Equal(2, listed)
+        Assert.Equal({"JCB", "AMEX"}, Column("SELECT credit_card_name FROM MST_CREDITCARD ORDER BY seq"))
+        Assert.True(CBool(Rows("SELECT use_creditcard_info FROM MST_SPEC_ACCNT_SETTING").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub SpecPrtSetting_SpecComments_AddEditAndSave()
+        Exec("DELETE FROM MST_SPEC_ACCNT_PRT_SPEC_CO")
+        Exec("INSERT INTO MST_SPEC_ACCNT_PRT_SPEC_CO (nspecco_no, spec_co_name, bizr_no, disp_no) VALUES (1, 'Main clinic', 'T100', 1)")
+        Using form As New FormSpecPrtSetting, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecPrtSetting)(
+                Sub(f)
+                    WhenShown(Of DialogSpecPrtSpecCo)(
+                        Sub(d)
+                            Dim grid = Ctl(Of C1FlexGrid)(d, "c1fg_spec_co")
+                            Assert.Equal(1, GridRows(grid))
+                            WhenShown(Of DialogSpecPrtSpecCoAddEdit)(
+                                Sub(a)
+                                    Ctl(Of TextBox)(a, "tbx_title").Text = "Branch"
+                                    Ctl(Of TextBox)(a, "tbx_comment").Text = "T200"
+                                    Press(a, "btn_ok")
+                                End Sub)
+                            Press(d, "btn_add_item")
+                            grid.Row = grid.Rows.Fixed
+                            WhenShown(Of DialogSpecPrtSpecCoAddEdit)(
+                                Sub(a)
+                                    Ctl(Of TextBox)(a, "tbx_title").Text = "Head"
+                                    Press(a, "btn_ok")
+                                End Sub)
+                            Press(d, "btn_edit_item")
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_spec_co")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Assert.Equal({"Head", "Branch"}, Column("SELECT spec_co_name FROM MST_SPEC_ACCNT_PRT_SPEC_CO ORDER BY disp_no"))
+        Assert.Equal({"T100", "T200"}, Column("SELECT bizr_no FROM MST_SPEC_ACCNT_PRT_SPEC_CO ORDER BY disp_no"))
+    End Sub
+
+    <Fact>
+    Public Sub SpecDiagnosis_GeneralNames_AddCategoryAndNameAndSave()
+        Exec("DELETE FROM MST_DIAG_CAT_GENERAL; DELETE FROM MST_DIAG_NAME_GENERAL")
+        Exec("INSERT INTO MST_DIAG_CAT_GENERAL (category_no, category_name, sort_no) VALUES (1, 'Skin', 1)")
+        Exec("INSERT INTO MST_DIAG_NAME_GENERAL (code, category_no, disp_name, sort_no) VALUES (10, 1, 'Dermatitis', 1)")
+        Using form As New FormSpecDiagnosis, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecDiagnosis)(
+                Sub(f)
+                    WhenShown(Of DialogSpecDiagList)(
+                        Sub(d)
+                            Dim names = Ctl(Of C1FlexGrid)(d, "c1fg_diag_name")
+                            Assert.Equal(1, GridRows(names))
+                            WhenShown(Of DialogSpecDiagCategoryAddEdit)(
+                                Sub(a)
+                                    Ctl(Of TextBox)(a, "tbx_category_name").Text = "Eye"
+                                    Press(a, "btn_ok")
+                                End Sub)
+                            Press(d, "btn_add_category")
+                            WhenShown(Of DialogSpecDiagNameAddEdit)(
+                                Sub(a)
+                                    Ctl(Of TextBox)(a, "tbx_diag_name").Text = "Cataract"
+                                    Press(a, "btn_ok")
+                                End Sub)
+                            Press(d, "btn_add_diag_name")
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_general")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Assert.Equal({"Skin", "Eye"}, Column("SELECT category_name FROM MST_DIAG_CAT_GENERAL ORDER BY sort_no"))
+        Assert.Equal({"Dermatitis", "Cataract"}, Column("SELECT disp_name FROM MST_DIAG_NAME_GENERAL ORDER BY category_no"))
+    End Sub
+
+    <Fact>
+    Public Sub SpecEtc_ByAttending_SavesTheChoice()
+        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, spec_accnt_new1) VALUES (1, 0)")
+        Dim shownNotUse As Boolean
+        Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecEtc)(
+                Sub(f)
+                    WhenShown(Of DialogSpecEtcByAttending)(
+                        Sub(d)
+                            shownNotUse = Ctl(Of RadioButton)(d, "rbtn_not_use").Checked
+                            Ctl(Of RadioButton)(d, "rbtn_use").Checked = True
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_spec_attending")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Assert.True(shownNotUse)
+        Assert.Equal({"1"}, Column("SELECT spec_accnt_new1 FROM MST_SPEC_ACCNT_SETTING"))
+    End Sub
+
+    ''' <summary>The point option's licence check stays in force: with no option key in the registry the
+    ''' dialog shows its not-licensed message; the use setting itself is still saved.</summary>
+    <Fact>
+    Public Sub SpecEtc_Point_ShowsNotLicensedAndSavesUse()
+        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, point_use) VALUES (1, 0)")
+        Dim message As String = Nothing
+        Dim rewriteShown As Boolean = True
+        Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecEtc)(
+                Sub(f)
+                    WhenShown(Of DialogSpecEtcPoint)(
+                        Sub(d)
+                            message = Ctl(Of Label)(d, "lbl_msg2").Text
+                            rewriteShown = Ctl(Of Panel)(d, "pnl_rewrite").Visible
+                            Ctl(Of RadioButton)(d, "rbtn_use").Checked = True
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_pt")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Dim notLicensed = GetType(FormMain).Assembly.GetType("ValdaVik.My.Resources.Resources").GetProperty("SpecEtcPointNotUse", System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public).GetValue(Nothing)
+        Assert.Equal(notLicensed, message)
+        Assert.False(rewriteShown)
+        Assert.True(CBool(Rows("SELECT point_use FROM MST_SPEC_ACCNT_SETTING").Rows(0)(0)))
+    End Sub
+
+    ''' <summary>The log sits behind the admin password: the password row's SELECT is hidden text, so
+    ''' the handler's own Catch ends it and neither the password prompt nor the log opens.</summary>
+    <Fact>
+    Public Sub SpecEtc_Log_StopsAtHiddenPasswordQuery()
+        Dim opened As Boolean = True
+        Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecEtc)(
+                Sub(f)
+                    Press(f, "btn_log")
+                    opened = Application.OpenForms.OfType(Of DialogPasswordInput)().Any() OrElse Application.OpenForms.OfType(Of DialogSpecEtcLog)().Any()
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+            Assert.Equal(0, boxes.Count)
+        End Using
+        CheckErrors()
+        Assert.False(opened)
+    End Sub
+
+    ''' <summary>Screens that stop at hidden text: the tax, receipt-proviso and print-style dialogs in
+    ''' InitializeComponent (combo items and resource keys are W.ap text), the fee sets in Load at their
+    ''' hidden SELECT (no handling there); no row is written.</summary>
+    <Fact>
+    Public Sub HiddenText_StopsTheirScreens()
+        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, tax_type) VALUES (1, 1)")
+        Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecEtcTax)
+        Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecPrtRcptProviso)
+        Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecPrtStyle)
+        Assert.IsAssignableFrom(Of SqlClient.SqlException)(LoadFailure(New FormSetRyokin))
+        Assert.Equal({"1"}, Column("SELECT tax_type FROM MST_SPEC_ACCNT_SETTING"))
+    End Sub
+
+    Private Shared Function LoadFailure(form As Form) As Exception
+        Dim failure As Exception = Nothing
+        Using owner As New Form, boxes As New MessageBoxAnswerer, closer As New System.Windows.Forms.Timer With {.Interval = 50}
+            ' Where the Load error goes to Application.ThreadException the form stays open: close it.
+            AddHandler closer.Tick, Sub() If form.Visible Then form.Close()
+            closer.Start()
+            Try
+                form.ShowDialog(owner)
+            Catch ex As Exception
+                failure = ex
+            End Try
+            form.Dispose()
+        End Using
+        If failure Is Nothing AndAlso Errors.Count > 0 Then failure = Errors(0)
+        Errors.Clear()
+        Return failure
+    End Function
+
+    ''' <summary>FormMain's fee button: no temporary data is found (its check query is hidden), so the
+    ''' fresh fee screen opens, and its Load stops at the blank SELECT of the fee categories.</summary>
+    <Fact>
+    Public Sub Ryokin_FromFormMain_StopsAtBlankLoadQuery()
+        Dim failure As Exception = Nothing
+        Using main As New FormMain, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormRyokin)(Sub(f) f.Close())
+            Try
+                main.GetType().GetMethod("btn_RyokinUriage1_Click", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(main, {main, EventArgs.Empty})
+            Catch ex As System.Reflection.TargetInvocationException
+                failure = ex.InnerException
+            End Try
+            Assert.False(Application.OpenForms.OfType(Of DialogRyokinTemp)().Any())
+        End Using
+        If failure Is Nothing AndAlso Errors.Count > 0 Then failure = Errors(0)
+        Errors.Clear()
+        CheckErrors()
+        Assert.IsAssignableFrom(Of SqlClient.SqlException)(failure)
+    End Sub
+
+    ''' <summary>Issue 3: a workbook the fee file export writes opens again with the same cells. The
+    ''' export button cannot be reached (the dialog's Load selects the category by a hidden column
+    ''' name), so the test hands the export's own Excel writer a fee table and reads the file back.</summary>
+    <Fact>
+    Public Sub RyokinFile_ExcelExport_WorkbookOpensAgainWithSameCells()
+        Dim dt As New DataTable
+        dt.Columns.Add("code", GetType(Integer))
+        dt.Columns.Add("name", GetType(String))
+        dt.Columns.Add("price", GetType(Double))
+        dt.Rows.Add(1, "初診料", 1500.0)
+        dt.Rows.Add(2, "Vaccine, 5-way", 6000.5)
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ryokin-" & Guid.NewGuid().ToString("N") & ".xls")
+        Try
+            Using dlg As New DialogRyokinFile(1, New DataTable, dt)
+                Dim written = dlg.GetType().GetMethod("UnderhandWriteSTFileXLS", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(dlg, {file, dt})
+                Assert.True(CBool(written))
+            End Using
+            Dim book As New C1.C1Excel.C1XLBook
+            book.Load(file)
+            Dim sheet As C1.C1Excel.XLSheet = book.Sheets(0)
+            Assert.Equal({"code", "name", "price"}, {sheet(0, 0).Value, sheet(0, 1).Value, sheet(0, 2).Value})
+            Assert.Equal("初診料", sheet(1, 1).Value)
+            Assert.Equal("Vaccine, 5-way", sheet(2, 1).Value)
+            Assert.Equal(2.0, CDbl(sheet(2, 0).Value))
+            Assert.Equal(6000.5, CDbl(sheet(2, 2).Value))
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+End Class

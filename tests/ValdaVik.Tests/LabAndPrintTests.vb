@@ -1,0 +1,235 @@
+''' <summary>
+''' Lab tests and blood exams, DM, insurance and printing (issue 16): each screen opened as FormMain's
+''' handler opens it, driven through its own buttons against the SQL Server stand-in.
+''' </summary>
+Public Class LabAndPrintTests
+    Implements IClassFixture(Of SqlServerFixture)
+
+    Private Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
+
+    Public Sub New(server As SqlServerFixture)
+    End Sub
+
+    ''' <summary>Count of dark pixels in a rectangle of a page image.</summary>
+    Private Shared Function Ink(page As Drawing.Bitmap, rc As Drawing.Rectangle) As Integer
+        Dim n As Integer = 0
+        For x = rc.Left To Math.Min(rc.Right, page.Width) - 1
+            For y = rc.Top To Math.Min(rc.Bottom, page.Height) - 1
+                If page.GetPixel(x, y).GetBrightness() < 0.5 Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
+    <Fact>
+    Public Sub FormPrint_PreviewPaintsTheReportFieldsText()
+        ' A tack-seal sheet as FormDmLabel hands it over: a report, its paper and the label margins.
+        Dim report As New C1.C1Report.C1Report
+        report.Sections.Detail.Height = 1440
+        report.Sections.Detail.Fields.Add("name", "ValdaVik Clinic", 0, 0, 4320, 720)
+        Dim margins = Activator.CreateInstance(GetType(ValdaVik.FormPrint).GetNestedType("MarginSetting", Flags), True)
+        Dim ctor = GetType(ValdaVik.FormPrint).GetConstructors(Flags).First(Function(c) c.GetParameters().Length = 3 AndAlso c.GetParameters()(2).ParameterType.Name = "MarginSetting")
+        Dim print As ValdaVik.FormPrint = DirectCast(ctor.Invoke({"A4PORT", report, margins}), ValdaVik.FormPrint)
+        Dim pages As List(Of Drawing.Image) = Nothing
+        Dim controlsBefore, controlsAfter As Integer
+        ' The preview button previews the report through EvviZo's FormPrintPreview.
+        Using driver As New L16.ModalDriver(20)
+            driver.On("FormPrintPreview", Sub(f)
+                                              Dim ctl = f.GetType().GetProperty("C1PrintPreviewControl1", Flags).GetValue(f)
+                                              Dim pane = ctl.GetType().GetProperty("PreviewPane").GetValue(ctl)
+                                              pages = DirectCast(L16.Field(pane, "_pages"), List(Of Drawing.Image))
+                                              f.Close()
+                                          End Sub)
+            ' Shown reads the printers' paper names against a maker's name that is hidden text (W.ap): choosing
+            ' the printer shows that failure in a message, and the paper list then stops there.
+            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(print, "FormPrint_Shown", print, EventArgs.Empty))
+            Assert.IsType(Of ArgumentNullException)(stop1.InnerException)
+            Assert.Equal(1, driver.Messages.Count)
+            controlsBefore = print.Controls.Count
+            L16.CallWith(print, "btn_print_preview_Click", print, EventArgs.Empty)
+            controlsAfter = print.Controls.Count
+            Assert.Empty(driver.Errors)
+            Assert.Equal({"FormPrintPreview"}, driver.Driven)
+        End Using
+        Assert.NotNull(pages)
+        Assert.Equal(1, pages.Count)
+        ' 100 dots an inch: the field (0,0)-(3",0.5") lies inside the 1" margins, from (100,100) on.
+        Dim page = DirectCast(pages(0), Drawing.Bitmap)
+        Assert.True(Ink(page, New Drawing.Rectangle(100, 100, 300, 50)) > 50)
+        Assert.Equal(0, Ink(page, New Drawing.Rectangle(100, 300, 300, 300)))
+        ' Rendering the pages leaves the print screen's own controls as they were.
+        Assert.Equal(controlsBefore, controlsAfter)
+        Assert.False(print.is_printed)
+    End Sub
+    Private Shared Function OpenNotices() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "FormNotice").ToList()
+    End Function
+
+    Private Shared Sub CloseNotices()
+        For Each f In OpenNotices()
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub KensaAgeType_SavesTheAgeBoundsFromTheTypicalScreen()
+        L16.Sql("DELETE FROM MST_BLOOD_EXAM_GENERAL")
+        L16.Sql("INSERT INTO MST_BLOOD_EXAM_GENERAL (YEARS_PUPPY_KITTY, YEARS_GERIATRIC) VALUES (@p0, @p1)", 1, 7)
+        Dim shown As String = Nothing
+        Using typical As New ValdaVik.FormBloodExamTypical, driver As New L16.ModalDriver(20)
+            driver.Answer(DialogResult.OK)
+            driver.On("DialogKensaAgeType", Sub(f)
+                                                shown = L16.Ctl(Of TextBox)(f, "tbx_puppykitty").Text & "/" & L16.Ctl(Of TextBox)(f, "tbx_geriatric").Text
+                                                L16.Ctl(Of TextBox)(f, "tbx_puppykitty").Text = "2"
+                                                L16.Ctl(Of TextBox)(f, "tbx_geriatric").Text = "9"
+                                                L16.Ctl(Of Button)(f, "btn_ok").PerformClick()
+                                            End Sub)
+            L16.CallWith(typical, "btn_age_Click", typical, EventArgs.Empty)
+            Assert.Empty(driver.Errors)
+            Assert.Equal(1, driver.Messages.Count)
+            Assert.Single(OpenNotices())
+            CloseNotices()
+        End Using
+        Assert.Equal("1/7", shown)
+        Assert.Equal(2L, CLng(L16.Scalar("SELECT YEARS_PUPPY_KITTY FROM MST_BLOOD_EXAM_GENERAL")))
+        Assert.Equal(9L, CLng(L16.Scalar("SELECT YEARS_GERIATRIC FROM MST_BLOOD_EXAM_GENERAL")))
+    End Sub
+
+    <Fact>
+    Public Sub KensaUser_SavesTheExaminersFromTheTypicalScreen()
+        L16.Sql("DELETE FROM MST_BLOOD_EXAM_USER")
+        For i = 1 To 4
+            L16.Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, @p2, @p3)", i, "user" & i, "", If(i = 1, 1, 0))
+        Next
+        Dim shown As String = Nothing
+        Using typical As New ValdaVik.FormBloodExamTypical, driver As New L16.ModalDriver(20)
+            driver.Answer(DialogResult.Yes)
+            driver.On("DialogKensaUser", Sub(f)
+                                             shown = L16.Ctl(Of TextBox)(f, "tbx_name1").Text & "/" & L16.Ctl(Of TextBox)(f, "tbx_name2").Enabled.ToString()
+                                             L16.Ctl(Of TextBox)(f, "tbx_name1").Text = "Dr. Berg"
+                                             L16.Ctl(Of CheckBox)(f, "cbx_is_use3").Checked = True
+                                             L16.Ctl(Of Button)(f, "btn_ok").PerformClick()
+                                         End Sub)
+            L16.CallWith(typical, "btn_user_Click", typical, EventArgs.Empty)
+            Assert.Empty(driver.Errors)
+            Assert.Equal(1, driver.Messages.Count)
+            Assert.Single(OpenNotices())
+            CloseNotices()
+        End Using
+        Assert.Equal("user1/False", shown)
+        Assert.Equal("Dr. Berg", CStr(L16.Scalar("SELECT name1 FROM MST_BLOOD_EXAM_USER WHERE no = 1")))
+        Assert.True(CBool(L16.Scalar("SELECT is_use FROM MST_BLOOD_EXAM_USER WHERE no = 3")))
+        Assert.False(CBool(L16.Scalar("SELECT is_use FROM MST_BLOOD_EXAM_USER WHERE no = 2")))
+    End Sub
+
+    <Fact>
+    Public Sub KensaItems_LoadStopsAtTheHiddenExaminerColumns()
+        L16.Sql("DELETE FROM MST_BLOOD_EXAM_USER")
+        For i = 1 To 4
+            L16.Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, '', 1)", i, "user" & i)
+        Next
+        ' FormBloodExamTypical opens the item screen plainly when no temporary data exists.
+        Using items As New ValdaVik.FormKensaItems
+            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(items, "FormKensaItems_Load", items, EventArgs.Empty))
+            ' The examiner title column (W.ap) is hidden text: LoadData stops reading the profile rows.
+            Assert.IsType(Of ArgumentNullException)(ex.InnerException)
+            Assert.Equal(4, DirectCast(L16.Field(items, "blood_exam_user"), DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KensaFormat_ListsTheFormatsAndItsNewFormatListUnfolds()
+        L16.Sql("DELETE FROM MST_BLOOD_EXAM_FORMAT")
+        L16.Sql("INSERT INTO MST_BLOOD_EXAM_FORMAT (CRC_KEY, ITEM_KEY, INTERNAL_FORMAT_NUM) VALUES (7, 1, 1)")
+        Using format As New ValdaVik.FormKensaFormat
+            ' Load reads the formats with their plain join.
+            L16.CallWith(format, "FormKensaFormat_Load", format, EventArgs.Empty)
+            Assert.Equal(1, DirectCast(L16.Field(format, "_dt"), DataTable).Rows.Count)
+            ' Shown sorts them by columns whose names are hidden text (W.ap): it stops there.
+            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(format, "FormKensaFormat_Shown", format, EventArgs.Empty))
+            Assert.IsType(Of ArgumentNullException)(ex.InnerException)
+            ' The arrow part of the new-format button opens the choice list, which unfolds from 5 px on its timer.
+            Dim button = L16.Ctl(Of Button)(format, "ddbtn_new_format")
+            L16.CallWith(format, "btn_new_format_MouseClick", button, New MouseEventArgs(MouseButtons.Left, 1, button.Width - 5, 5, 0))
+            Dim list = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "DropDownItemKensa")
+            Dim until = Date.Now.AddSeconds(5)
+            Do While list.Height < 42 AndAlso Date.Now < until
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+            Assert.InRange(list.Height, 42, 60)
+            Assert.Equal(2, list.Controls.OfType(Of Label)().Count(Function(l) l.Height = 20))
+            list.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BloodEval_OpeningStopsAtItsHiddenGridLayoutKey()
+        ' FormMain's btn_blood_eval builds FormBloodEval: its designer reads the grid layout under a key that is hidden text.
+        Assert.Throws(Of ArgumentNullException)(Function() New ValdaVik.FormBloodEval)
+    End Sub
+
+    <Fact>
+    Public Sub BloodPrtSetting_OpeningStopsAtItsHiddenStyleNames()
+        ' The print style choices of FormBloodPrtSetting are hidden text (My.Resources.Resource600).
+        Assert.Throws(Of ArgumentNullException)(Function() New ValdaVik.FormBloodPrtSetting)
+    End Sub
+
+    <Fact>
+    Public Sub DmComment_TypeGridShowsItsRowsAndAnswersAClick()
+        Using comment As New ValdaVik.FormDmComment
+            comment.CreateControl()
+            ' Load reads MST_DM_COMMENT and puts the six comment kinds in the left grid; selecting the first
+            ' raises SelChange, whose comment filter is hidden text (W.ap): the handler stops there.
+            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(comment, "FormDmComment_Load", comment, EventArgs.Empty))
+            Assert.IsType(Of SyntaxErrorException)(stop1.InnerException)
+            Dim grid = L16.Ctl(Of C1.Win.C1FlexGrid.C1FlexGrid)(comment, "c1fg_type")
+            Assert.Equal(grid.Rows.Fixed + 6, grid.Rows.Count)
+            ' A click on the fourth kind selects it through the grid's own events.
+            Dim before As Integer = 0
+            AddHandler grid.BeforeSelChange, Sub(s, e) before += 1
+            Dim rc = grid.GetCellRect(grid.Rows.Fixed + 3, grid.Cols.Count - 1)
+            Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Flags)
+            Dim stop2 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() onMouseDown.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, rc.X + 2, rc.Y + 2, 0)}))
+            Assert.IsType(Of SyntaxErrorException)(stop2.InnerException)
+            Assert.Equal(1, before)
+            Assert.Equal(grid.Rows.Fixed + 3, grid.Row)
+        End Using
+        Assert.Equal(0L, Count("MST_DM_COMMENT"))
+    End Sub
+
+    <Fact>
+    Public Sub DmLabel_LoadStopsAtItsHiddenPositionSql()
+        Using label As New ValdaVik.FormDmLabel
+            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(label, "FormDmLabel_Load", label, EventArgs.Empty))
+            Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
+        End Using
+        Assert.Equal(0L, Count("MST_PRT_POS"))
+    End Sub
+
+    <Fact>
+    Public Sub DmPostCard_WarnsAndClosesWithoutItsLayoutFile()
+        Using card As New ValdaVik.FormDmPostCard, driver As New L16.ModalDriver(20)
+            ' The layout file's name is hidden text, so Load finds no file, warns and closes.
+            L16.CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
+            Assert.Equal(1, driver.Messages.Count)
+            Assert.Equal(0, DirectCast(L16.Field(card, "m_table1"), DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ins_AllInsurersOpenWithoutAnEditionAndTheirDialogStopsAtHiddenSql()
+        Using ins As New ValdaVik.FormIns
+            L16.CallWith(ins, "Form_Load", ins, EventArgs.Empty)
+            ' No edition in the registry: the edition check leaves all three insurers.
+            Assert.True(L16.Ctl(Of Button)(ins, "btn_anicom").Enabled)
+            Assert.True(L16.Ctl(Of Button)(ins, "btn_ipet").Enabled)
+            Assert.True(L16.Ctl(Of Button)(ins, "btn_pf").Enabled)
+            Using dialog As New ValdaVik.DialogIns(ValdaVik.FormIns.InsType.Anicom)
+                Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(dialog, "DialogIns_Load", dialog, EventArgs.Empty))
+                Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
+            End Using
+        End Using
+        Assert.Equal(0L, Count("MST_INS"))
+    End Sub
+End Class

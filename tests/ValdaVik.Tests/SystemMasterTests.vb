@@ -1,0 +1,172 @@
+''' <summary>
+''' Issue 17 jobs: number (call) display with its port and friend buttons, hospital card, system
+''' passwords and the e-chart masters, each opened as FormMain's handler opens it, against the SQL
+''' Server stand-in. The registration, licence, product and password checks stay in force.
+''' </summary>
+Public Class SystemMasterTests
+    Implements IClassFixture(Of SqlServerFixture)
+
+    Public Sub New(server As SqlServerFixture)
+        I17.ResetConnections()
+    End Sub
+
+    <Fact>
+    Public Sub NumberDisplay_ProductGateKeepsUdpOff_AndSaveStopsAtHiddenSql()
+        Dim udpEditable As Boolean = True, afterOk As DialogResult = DialogResult.Abort
+        ' Answers: the load message, DialogNumDispUpdWarn, Yes to DialogNumDispConfirm, the save's
+        ' error message.
+        Using main As New ValdaVik.FormMain, d As New ModalDriver(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
+            d.On(Of ValdaVik.FormNumberDisplay)(
+                Sub(f)
+                    udpEditable = I17.Ctl(Of Boolean)(f, "cantChange")
+                    I17.Ctl(Of RadioButton)(f, "rbtn_UDP_not_send").Checked = True
+                    I17.Ctl(Of RadioButton)(f, "rbtn_UDP_send").Checked = True
+                    I17.Ctl(Of Button)(f, "btn_ok").PerformClick()
+                    afterOk = f.DialogResult
+                    I17.Ctl(Of Button)(f, "btn_cancel").PerformClick()
+                End Sub)
+            Assert.Null(I17Events.Click(main, "btn_Etc7_Click"))
+            ' Load reads MST_ND with hidden SQL (W.ap) and shows its message; after the confirm
+            ' dialog the update's SQL is hidden too, so the save shows its error and stays open.
+            Assert.Equal({"FormNumberDisplay", "MessageBoxForm", "DialogNumDispUpdWarn", "DialogNumDispConfirm", "MessageBoxForm"}, d.Seen.ToArray())
+        End Using
+        ' No licence is registered, so the product type is Trial and the UDP settings stay locked.
+        Assert.False(udpEditable)
+        Assert.Equal(DialogResult.None, afterOk)
+        Assert.Equal(0L, Count("MST_ND"))
+    End Sub
+
+    <Fact>
+    Public Sub NumberDisplay_PortButtons_OpenThePortDialogForTheirOwnLabel()
+        Dim asked As New List(Of String)
+        Using form As New ValdaVik.FormNumberDisplay, d As New ModalDriver
+            d.On(Of ValdaVik.DialogPortNoSetting)(
+                Sub(dlg)
+                    Dim current As String = I17.Ctl(Of String)(dlg, "_current_port_no")
+                    asked.Add(current)
+                    ' COM1 to COM15 are listed. The row of the current port is chosen: a port in
+                    ' use (this machine has no COM ports) is refused with a message and the dialog
+                    ' stays open until Cancel; a free one is taken.
+                    Dim grid = I17.Ctl(Of C1.Win.C1FlexGrid.C1FlexGrid)(dlg, "c1fg")
+                    asked.Add(CStr(grid.Rows.Count))
+                    grid.Row = CInt(current.Substring(3)) - 1
+                    Dim free As Boolean = CBool(grid(grid.Row, "enable_tag"))
+                    I17.Ctl(Of Button)(dlg, "btn_ok").PerformClick()
+                    asked.Add(CStr(free = (dlg.DialogResult = DialogResult.OK)))
+                    If dlg.DialogResult = DialogResult.None Then
+                        I17.Ctl(Of Button)(dlg, "btn_cancel").PerformClick()
+                    End If
+                End Sub)
+            form.Show()
+            I17.Ctl(Of Label)(form, "lbl_port_no1").Text = "COM3"
+            I17.Ctl(Of Label)(form, "lbl_aloha_port_no2").Text = "COM7"
+            ' The aloha panel is hidden until an adapter is chosen, so the handler is called as the
+            ' button's click would call it.
+            Assert.Null(I17Events.Click(form, "btn_port_no_Click", I17.Ctl(Of Button)(form, "btn_port_no")))
+            Assert.Null(I17Events.Click(form, "btn_port_no_Click", I17.Ctl(Of Button)(form, "btn_aloha_port2")))
+            Assert.Equal({"COM3", "15", "True", "COM7", "15", "True"}, asked.ToArray())
+            Assert.Equal("COM3", I17.Ctl(Of Label)(form, "lbl_port_no1").Text)
+            Assert.Equal("COM7", I17.Ctl(Of Label)(form, "lbl_aloha_port_no2").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FriendList_OpensFromNumberDisplay_AndStopsAtItsHiddenFilterNames()
+        I17.Sql("INSERT INTO TBL_FRIEND (no, name1, yakuwari, jika1, jika2, rev, email1, email2, team, tel, tel_naisen) VALUES (1, 'A', '', '', '', '', '', '', '0', '', '')")
+        Using form As New ValdaVik.FormNumberDisplay, d As New ModalDriver
+            form.Show()
+            ' FormFriend's designer fills its filter list with hidden texts (W.ap msg243-247), so
+            ' the list screen stops while it is built; the stored rows stay as they were.
+            Dim ex = I17Events.Click(form, "btn_friend_db_Click")
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("FormFriend.InitializeComponent", ex.StackTrace)
+        End Using
+        Assert.Equal(1L, Count("TBL_FRIEND"))
+    End Sub
+
+    <Fact>
+    Public Sub HospCard_LoadStopsWithoutTheDefaultRowItsHiddenSqlWouldWrite()
+        Using form As New ValdaVik.FormHospCard, d As New ModalDriver
+            ' The settings row is added through the readable SQL; the card's default row is
+            ' written by hidden SQL (W.ap), so reading it back finds none.
+            Dim ex = I17Events.Load(form)
+            Assert.IsType(Of IndexOutOfRangeException)(ex)
+            Assert.Contains("ReadDefault", ex.StackTrace)
+            ' The print's layout file name is hidden too (Language.get), so printing stops where
+            ' the layout path is built, before the preview.
+            ex = I17Events.Click(form, "btn_print_front_Click")
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("btn_print_front_Click", ex.StackTrace)
+            Assert.Empty(d.Seen)
+        End Using
+        Assert.Equal(1L, Count("MST_ID_HOSP_SETTING"))
+        Assert.Equal(0L, Count("MST_ID_HOSP_CARD"))
+    End Sub
+
+    <Fact>
+    Public Sub Passwords_BothFormMainButtonsOpenFormGeneralPw_WhoseReadIsHidden()
+        Using pw As New ValdaVik.FormGeneralPw
+            Dim ex = I17Events.Load(pw)
+            Assert.IsType(Of SqlClient.SqlException)(ex)
+            Assert.Contains("readAdminPwInfo", ex.StackTrace)
+        End Using
+        Using main As New ValdaVik.FormMain, d As New ModalDriver
+            For Each button In {"btn_general_pw", "btn_security_pw"}
+                Dim ex = I17Events.Click(main, "btn_general_pw_Click", I17.Ctl(Of Button)(main, button))
+                Assert.NotNull(ex)
+                Assert.Contains("FormGeneralPw", ex.ToString())
+            Next
+        End Using
+        Assert.Equal(0L, Count("MST_PW"))
+    End Sub
+
+    <Fact>
+    Public Sub EkarteMedicalTerm_StopsWhileBuiltAtItsHiddenGridLayout()
+        Using main As New ValdaVik.FormMain, d As New ModalDriver
+            Dim ex = I17Events.Click(main, "btn_etc9_Click")
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("FormEkarteMedicalTerm.InitializeComponent", ex.StackTrace)
+            Assert.Empty(d.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EkartePrescription_ListStopsAtItsHiddenTables_AddDialogAtItsHiddenColumns()
+        Using list As New ValdaVik.FormEkartePrescription, d As New ModalDriver
+            ' GetInitData reads hidden tables (W.ad.T/Z/h) and swallows the failure, so Shown
+            ' finds no columns to sort the list by. (Load and Shown are raised as ShowDialog
+            ' raises them; an exception out of Mono's modal loop would upset the later tests.)
+            Assert.Null(I17Events.Load(list))
+            Dim ex = I17Events.Raise(list, "OnShown")
+            Assert.IsType(Of IndexOutOfRangeException)(ex)
+            Assert.Contains("AddGridRow", ex.StackTrace)
+            ' The file in/out dialog opens on the (empty) lists; closed unchanged, nothing is taken over.
+            d.On(Of ValdaVik.DialogEkartePrescriptionFile)(Sub(f) f.DialogResult = DialogResult.Cancel)
+            Assert.Null(I17Events.Click(list, "btn_file_io_Click"))
+            Assert.Contains("DialogEkartePrescriptionFile", d.Seen)
+        End Using
+        Dim prescriptions As New DataTable
+        Using dlg As New ValdaVik.DialogEkartePrescriptionAddEdit(prescriptions, New DataTable, New DataTable), d As New ModalDriver
+            dlg.Show()
+            I17.Ctl(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
+            I17.Ctl(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
+            Assert.Equal("", I17.Ctl(Of Label)(dlg, "lbl_ryokin_name").Text)
+            Dim ex = I17Events.Click(dlg, "btn_ok_Click")
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Equal(DialogResult.None, dlg.DialogResult)
+        End Using
+        Assert.Equal(0, prescriptions.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EkarteInquiryTemplates_LoadStopsAtItsHiddenSelect()
+        Using tpl As New ValdaVik.DialogEkarteInquiryTpl, d As New ModalDriver
+            Dim ex = I17Events.Load(tpl)
+            Assert.IsType(Of InvalidOperationException)(ex)
+            Assert.Contains("DialogEkarteInquiryTpl_Load", ex.StackTrace)
+        End Using
+        Using main As New ValdaVik.FormMain, d As New ModalDriver
+            Assert.NotNull(I17Events.Click(main, "btn_etc11_Click"))
+        End Using
+    End Sub
+End Class

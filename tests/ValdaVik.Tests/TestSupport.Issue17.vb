@@ -1,0 +1,146 @@
+''' <summary>
+''' Drives the modal forms the code under test opens: a form of a registered type gets its action
+''' (fill it, press its button), every other modal form (message boxes) is answered with the next
+''' answer in line, or with the default answer.
+''' </summary>
+Public NotInheritable Class ModalDriver
+    Implements IDisposable
+
+    Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 100}
+    Private ReadOnly actions As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly answers As New Queue(Of DialogResult)
+    Private ReadOnly handled As New List(Of Form)
+
+    ''' <summary>The answer for a message box when no queued answer is left.</summary>
+    Public Property DefaultAnswer As DialogResult = DialogResult.Cancel
+
+    ''' <summary>Each modal form seen, in order (type names).</summary>
+    Public ReadOnly Property Seen As New List(Of String)
+
+    Private ReadOnly before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+
+    Public Sub New(ParamArray queued As DialogResult())
+        For Each answer In queued
+            answers.Enqueue(answer)
+        Next
+        AddHandler timer.Tick, AddressOf OnTick
+        timer.Start()
+    End Sub
+
+    Public Sub [On](Of T As Form)(act As Action(Of T))
+        actions(GetType(T)) = Sub(f) act(DirectCast(f, T))
+    End Sub
+
+    ''' <summary>The message boxes seen (modal forms without an action).</summary>
+    Public ReadOnly Property Boxes As Integer
+
+    Private ReadOnly pending As New List(Of Form)
+
+    Private Sub OnTick(sender As Object, e As EventArgs)
+        Dim open As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+        For Each f As Form In open.Where(Function(x) Not handled.Contains(x))
+            handled.Add(f)
+            Seen.Add(f.GetType().Name)
+            If actions.ContainsKey(f.GetType()) Then
+                pending.Add(f)
+            Else
+                _Boxes += 1
+                f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DefaultAnswer)
+            End If
+        Next
+        ' A form's action runs once it is the top modal form (its Load and the boxes Load opened
+        ' are done); it is posted, so the tick returns and keeps answering the boxes it opens.
+        For Each f As Form In pending.ToList()
+            If open.LastOrDefault() Is f Then
+                pending.Remove(f)
+                Dim act As Action(Of Form) = actions(f.GetType())
+                Dim target As Form = f
+                f.BeginInvoke(New MethodInvoker(Sub() act(target)))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Stops, and disposes the forms left open by a screen that failed while shown.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not before.Contains(x)).ToList()
+            f.Dispose()
+        Next
+        ' Under Mono a modal loop that an exception left (Load failing inside ShowDialog) leaves its end
+        ' behind, and the next ShowDialog would end on it at once: run empty modal loops until one waits.
+        For i As Integer = 1 To 5
+            Using f As New Form With {.ShowInTaskbar = False}, t As New System.Windows.Forms.Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub() f.Close()
+                Dim started As Date = Date.Now
+                t.Start()
+                f.ShowDialog()
+                If (Date.Now - started).TotalMilliseconds >= 150 Then Exit For
+            End Using
+        Next
+    End Sub
+End Class
+
+''' <summary>Reads a form's control or field by name (the designer's fields are Friend).</summary>
+Public NotInheritable Class I17
+    Public Shared Function Ctl(Of T)(target As Object, name As String) As T
+        Dim t0 As Type = target.GetType()
+        Do While t0 IsNot Nothing
+            Dim f = t0.GetField(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return CType(f.GetValue(target), T)
+            Dim p = t0.GetProperty(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return CType(p.GetValue(target), T)
+            t0 = t0.BaseType
+        Loop
+        Throw New MissingMemberException(target.GetType().Name, name)
+    End Function
+
+    ''' <summary>
+    ''' The program builds its connection strings once (W.ClsConst); a test class whose fixture
+    ''' started a new stand-in makes it build them again, as a fresh start of the program would.
+    ''' </summary>
+    Public Shared Sub ResetConnections()
+        Dim t As Type = GetType(ValdaVik.FormMain).Assembly.GetType("W.ClsConst", True)
+        For Each name In {"connStr1", "connStr2"}
+            t.GetField(name, System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.NonPublic).SetValue(Nothing, Nothing)
+        Next
+    End Sub
+
+    ''' <summary>Runs SQL against the Clinic database through SqlClient (seeding rows).</summary>
+    Public Shared Sub Sql(sql As String)
+        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
+            cn.Open()
+            Using cmd As New SqlClient.SqlCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+End Class
+
+''' <summary>Calls a form's event handlers and protected event raisers by name.</summary>
+Public NotInheritable Class I17Events
+    Private Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
+
+    ''' <summary>Runs handler(sender, EventArgs.Empty) as the designer's wiring would; returns what it throws.</summary>
+    Public Shared Function Click(target As Object, handler As String, Optional sender As Object = Nothing) As Exception
+        Return Invoke(target, target.GetType().GetMethod(handler, Flags), {sender, EventArgs.Empty})
+    End Function
+
+    ''' <summary>Raises Load (OnLoad) as Show would; returns what its handlers throw.</summary>
+    Public Shared Function Load(form As Form) As Exception
+        Return Raise(form, "OnLoad")
+    End Function
+
+    ''' <summary>Raises an event through its protected raiser (OnLoad, OnShown ...); returns what its handlers throw.</summary>
+    Public Shared Function Raise(form As Form, raiser As String) As Exception
+        Return Invoke(form, GetType(Form).GetMethod(raiser, Flags), {EventArgs.Empty})
+    End Function
+
+    Private Shared Function Invoke(target As Object, m As System.Reflection.MethodInfo, args As Object()) As Exception
+        Try
+            m.Invoke(target, args)
+            Return Nothing
+        Catch ex As System.Reflection.TargetInvocationException
+            Return ex.InnerException
+        End Try
+    End Function
+End Class
