@@ -41,6 +41,10 @@ namespace EvviZo.Tests.Jobs
 		{
 			MDIParentStart main = Reflect.ShowScreen(Reflect.Mode("MODE_RESERVE"));
 			FormReserve screen = main.childFormReserve;
+			// Load switches the screen's docking tab to the calendar page, the one holding the month calendar.
+			Reflect.Call(screen, "FormReserve_Load", screen, EventArgs.Empty);
+			Assert.Equal((int)FormReserve.TABIDX.IDX_1_CAL, screen.C1DockingTab1.SelectedIndex);
+			Assert.True(screen.C1DockingTab1.SelectedTab.Contains(screen.calendarlarge));
 			((UserCtrlCalendarLarge)Reflect.Get(screen, "calendarlarge")).SelectedDay = "2027/2/10";
 			DialogReserveRegistEdit entry = null;
 			using (ModalCloser closer = new ModalCloser())
