@@ -8,7 +8,6 @@ Public Class ClinicMasterTests
     Implements IClassFixture(Of SqlServerFixture)
 
     Public Sub New(server As SqlServerFixture)
-        ScreenDriver.ForgetConnection()
     End Sub
 
     <Fact>

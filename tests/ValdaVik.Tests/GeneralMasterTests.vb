@@ -7,7 +7,6 @@ Public Class GeneralMasterTests
     Implements IClassFixture(Of SqlServerFixture)
 
     Public Sub New(server As SqlServerFixture)
-        ScreenDriver.ForgetConnection()
     End Sub
 
     Private Shared Function Box(Of T)(f As Form, name As String) As T

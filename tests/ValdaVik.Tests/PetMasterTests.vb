@@ -6,7 +6,6 @@ Public Class PetMasterTests
     Implements IClassFixture(Of SqlServerFixture)
 
     Public Sub New(server As SqlServerFixture)
-        ScreenDriver.ForgetConnection()
     End Sub
 
     <Fact>

@@ -7,7 +7,6 @@ Public Class SystemMasterTests
     Implements IClassFixture(Of SqlServerFixture)
 
     Public Sub New(server As SqlServerFixture)
-        I17.ResetConnections()
     End Sub
 
     <Fact>

@@ -114,17 +114,6 @@ Public NotInheritable Class ScreenDriver
         End Using
     End Function
 
-    ''' <summary>
-    ''' The program builds its connection strings once (W.ClsConst); each test class starts its
-    ''' own stand-in, so the strings are built again for it.
-    ''' </summary>
-    Public Shared Sub ForgetConnection()
-        Dim consts As Type = GetType(ValdaVik.FormMain).Assembly.GetType("W.ClsConst", True)
-        For Each name In {"connStr1", "connStr2"}
-            consts.GetField(name, System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.NonPublic).SetValue(Nothing, Nothing)
-        Next
-    End Sub
-
     ''' <summary>The exception itself, or the one a reflection call wrapped.</summary>
     Public Shared Function Cause(ex As Exception) As Exception
         Return If(TypeOf ex Is System.Reflection.TargetInvocationException AndAlso ex.InnerException IsNot Nothing, ex.InnerException, ex)

@@ -94,17 +94,6 @@ Public NotInheritable Class I17
         Throw New MissingMemberException(target.GetType().Name, name)
     End Function
 
-    ''' <summary>
-    ''' The program builds its connection strings once (W.ClsConst); a test class whose fixture
-    ''' started a new stand-in makes it build them again, as a fresh start of the program would.
-    ''' </summary>
-    Public Shared Sub ResetConnections()
-        Dim t As Type = GetType(ValdaVik.FormMain).Assembly.GetType("W.ClsConst", True)
-        For Each name In {"connStr1", "connStr2"}
-            t.GetField(name, System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.NonPublic).SetValue(Nothing, Nothing)
-        Next
-    End Sub
-
     ''' <summary>Runs SQL against the Clinic database through SqlClient (seeding rows).</summary>
     Public Shared Sub Sql(sql As String)
         Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
