@@ -12,8 +12,8 @@ Public Class ClinicMasterTests
 
     <Fact>
     Public Sub ClinicData_StopsAtItsHiddenImageName()
-        ScreenDriver.Sql("DELETE FROM MST_CLINIC")
-        ScreenDriver.Sql("INSERT INTO MST_CLINIC (id, clinic_name) VALUES (1, N'みなと動物病院')")
+        Sql("DELETE FROM MST_CLINIC")
+        Sql("INSERT INTO MST_CLINIC (id, clinic_name) VALUES (1, N'みなと動物病院')")
         Dim shown As Boolean
         Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormClinicData)("btn_Master1_Click", "btn_cancel", shown)
         ' InitializeComponent reads the default home image by a resource name that is hidden text.
@@ -21,7 +21,7 @@ Public Class ClinicMasterTests
         Dim ex = ScreenDriver.Cause(errors.Single())
         Assert.IsType(Of ArgumentNullException)(ex)
         Assert.Contains("FormClinicData.InitializeComponent", ex.StackTrace)
-        Assert.Equal("みなと動物病院", ScreenDriver.Value("SELECT clinic_name FROM MST_CLINIC"))
+        Assert.Equal("みなと動物病院", Value("SELECT clinic_name FROM MST_CLINIC"))
     End Sub
 
     <Fact>
@@ -37,16 +37,16 @@ Public Class ClinicMasterTests
 
     <Fact>
     Public Sub CustNumbering_ReadsTheGeneralRowAndKeepsItWhenTheUpdateFails()
-        ScreenDriver.Sql("DELETE FROM MST_GENERAL")
-        ScreenDriver.Sql("INSERT INTO MST_GENERAL (INTEGER_NO, SYS_INT) VALUES ('CUST', 0)")
+        Sql("DELETE FROM MST_GENERAL")
+        Sql("INSERT INTO MST_GENERAL (INTEGER_NO, SYS_INT) VALUES ('CUST', 0)")
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             Dim result As DialogResult = DialogResult.None
             d.On(Of ValdaVik.FormCustNumbering)(Sub(f)
-                                                     ScreenDriver.Member(Of RadioButton)(f, "rbtn_cust_no_auto").Checked = True
+                                                     Member(Of RadioButton)(f, "rbtn_cust_no_auto").Checked = True
                                                      d.Answers.Enqueue(DialogResult.Yes)
-                                                     ScreenDriver.Press(f, "btn_ok")
+                                                     Press(f, "btn_ok")
                                                      result = f.DialogResult
-                                                     ScreenDriver.Press(f, "btn_cancel")
+                                                     Press(f, "btn_cancel")
                                                  End Sub)
             d.RunHandler(main, "btn_Master3_Click")
             ' The general row is read, but its column name is hidden text; so is the update's SQL,
@@ -55,7 +55,7 @@ Public Class ClinicMasterTests
             Assert.Equal(2, d.Messages.Count)
             Assert.Equal(DialogResult.None, result)
         End Using
-        Assert.Equal(0L, ScreenDriver.Value("SELECT SYS_INT FROM MST_GENERAL WHERE INTEGER_NO = 'CUST'"))
+        Assert.Equal(0L, Value("SELECT SYS_INT FROM MST_GENERAL WHERE INTEGER_NO = 'CUST'"))
     End Sub
 
     <Fact>
@@ -63,13 +63,13 @@ Public Class ClinicMasterTests
         Dim opened As New List(Of String)
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormCustSetting)(Sub(f)
-                                                   ScreenDriver.Press(f, "btn_dm_userdef")
-                                                   ScreenDriver.Press(f, "btn_custtype_nextreason")
+                                                   Press(f, "btn_dm_userdef")
+                                                   Press(f, "btn_custtype_nextreason")
                                                End Sub)
             d.On(Of ValdaVik.DialogCustDmUserDef)(Sub(f)
                                                        ' The editor hides its opener while it is up.
                                                        opened.Add(f.GetType().Name & If(f.Owner.Visible, "", "-owner"))
-                                                       ScreenDriver.Press(f, "btn_cancel")
+                                                       Press(f, "btn_cancel")
                                                    End Sub)
             d.RunHandler(main, "btn_Master4_Click")
             Assert.Equal({"DialogCustDmUserDef-owner"}, opened)

@@ -21,26 +21,26 @@ Public Class FeeMasterTests
 
     <Fact>
     Public Sub SpecEtc_CreditCards_AddDeleteAndSave()
-        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING; DELETE FROM MST_CREDITCARD")
-        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, use_creditcard_info) VALUES (1, 0)")
-        Exec("INSERT INTO MST_CREDITCARD (credit_card_name, is_visible, seq) VALUES ('VISA', 1, 1), ('JCB', 1, 2)")
+        Sql("DELETE FROM MST_SPEC_ACCNT_SETTING; DELETE FROM MST_CREDITCARD")
+        Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, use_creditcard_info) VALUES (1, 0)")
+        Sql("INSERT INTO MST_CREDITCARD (credit_card_name, is_visible, seq) VALUES ('VISA', 1, 1), ('JCB', 1, 2)")
         Dim listed As Integer
         Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
             WhenShown(Of FormSpecEtc)(
                 Sub(f)
                     WhenShown(Of DialogSpecEtcCreditCard)(
                         Sub(d)
-                            Dim grid = Ctl(Of C1FlexGrid)(d, "c1fg_creditcard")
+                            Dim grid = Member(Of C1FlexGrid)(d, "c1fg_creditcard")
                             listed = GridRows(grid)
                             WhenShown(Of DialogSpecEtcCreditCardAddEdit)(
                                 Sub(a)
-                                    Ctl(Of TextBox)(a, "tbx_name").Text = "AMEX"
+                                    Member(Of TextBox)(a, "tbx_name").Text = "AMEX"
                                     Press(a, "btn_ok")
                                 End Sub)
                             Press(d, "btn_add_item")
                             grid.Row = grid.Rows.Fixed
                             Press(d, "btn_delete_item")
-                            Ctl(Of CheckBox)(d, "cbx_is_use_creditcard").Checked = True
+                            Member(Of CheckBox)(d, "cbx_is_use_creditcard").Checked = True
                             Press(d, "btn_ok")
                         End Sub)
                     Press(f, "btn_creditcard")
@@ -56,26 +56,26 @@ Public Class FeeMasterTests
 
     <Fact>
     Public Sub SpecPrtSetting_SpecComments_AddEditAndSave()
-        Exec("DELETE FROM MST_SPEC_ACCNT_PRT_SPEC_CO")
-        Exec("INSERT INTO MST_SPEC_ACCNT_PRT_SPEC_CO (nspecco_no, spec_co_name, bizr_no, disp_no) VALUES (1, 'Main clinic', 'T100', 1)")
+        Sql("DELETE FROM MST_SPEC_ACCNT_PRT_SPEC_CO")
+        Sql("INSERT INTO MST_SPEC_ACCNT_PRT_SPEC_CO (nspecco_no, spec_co_name, bizr_no, disp_no) VALUES (1, 'Main clinic', 'T100', 1)")
         Using form As New FormSpecPrtSetting, boxes As New MessageBoxAnswerer
             WhenShown(Of FormSpecPrtSetting)(
                 Sub(f)
                     WhenShown(Of DialogSpecPrtSpecCo)(
                         Sub(d)
-                            Dim grid = Ctl(Of C1FlexGrid)(d, "c1fg_spec_co")
+                            Dim grid = Member(Of C1FlexGrid)(d, "c1fg_spec_co")
                             Assert.Equal(1, GridRows(grid))
                             WhenShown(Of DialogSpecPrtSpecCoAddEdit)(
                                 Sub(a)
-                                    Ctl(Of TextBox)(a, "tbx_title").Text = "Branch"
-                                    Ctl(Of TextBox)(a, "tbx_comment").Text = "T200"
+                                    Member(Of TextBox)(a, "tbx_title").Text = "Branch"
+                                    Member(Of TextBox)(a, "tbx_comment").Text = "T200"
                                     Press(a, "btn_ok")
                                 End Sub)
                             Press(d, "btn_add_item")
                             grid.Row = grid.Rows.Fixed
                             WhenShown(Of DialogSpecPrtSpecCoAddEdit)(
                                 Sub(a)
-                                    Ctl(Of TextBox)(a, "tbx_title").Text = "Head"
+                                    Member(Of TextBox)(a, "tbx_title").Text = "Head"
                                     Press(a, "btn_ok")
                                 End Sub)
                             Press(d, "btn_edit_item")
@@ -93,25 +93,25 @@ Public Class FeeMasterTests
 
     <Fact>
     Public Sub SpecDiagnosis_GeneralNames_AddCategoryAndNameAndSave()
-        Exec("DELETE FROM MST_DIAG_CAT_GENERAL; DELETE FROM MST_DIAG_NAME_GENERAL")
-        Exec("INSERT INTO MST_DIAG_CAT_GENERAL (category_no, category_name, sort_no) VALUES (1, 'Skin', 1)")
-        Exec("INSERT INTO MST_DIAG_NAME_GENERAL (code, category_no, disp_name, sort_no) VALUES (10, 1, 'Dermatitis', 1)")
+        Sql("DELETE FROM MST_DIAG_CAT_GENERAL; DELETE FROM MST_DIAG_NAME_GENERAL")
+        Sql("INSERT INTO MST_DIAG_CAT_GENERAL (category_no, category_name, sort_no) VALUES (1, 'Skin', 1)")
+        Sql("INSERT INTO MST_DIAG_NAME_GENERAL (code, category_no, disp_name, sort_no) VALUES (10, 1, 'Dermatitis', 1)")
         Using form As New FormSpecDiagnosis, boxes As New MessageBoxAnswerer
             WhenShown(Of FormSpecDiagnosis)(
                 Sub(f)
                     WhenShown(Of DialogSpecDiagList)(
                         Sub(d)
-                            Dim names = Ctl(Of C1FlexGrid)(d, "c1fg_diag_name")
+                            Dim names = Member(Of C1FlexGrid)(d, "c1fg_diag_name")
                             Assert.Equal(1, GridRows(names))
                             WhenShown(Of DialogSpecDiagCategoryAddEdit)(
                                 Sub(a)
-                                    Ctl(Of TextBox)(a, "tbx_category_name").Text = "Eye"
+                                    Member(Of TextBox)(a, "tbx_category_name").Text = "Eye"
                                     Press(a, "btn_ok")
                                 End Sub)
                             Press(d, "btn_add_category")
                             WhenShown(Of DialogSpecDiagNameAddEdit)(
                                 Sub(a)
-                                    Ctl(Of TextBox)(a, "tbx_diag_name").Text = "Cataract"
+                                    Member(Of TextBox)(a, "tbx_diag_name").Text = "Cataract"
                                     Press(a, "btn_ok")
                                 End Sub)
                             Press(d, "btn_add_diag_name")
@@ -129,16 +129,16 @@ Public Class FeeMasterTests
 
     <Fact>
     Public Sub SpecEtc_ByAttending_SavesTheChoice()
-        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING")
-        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, spec_accnt_new1) VALUES (1, 0)")
+        Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, spec_accnt_new1) VALUES (1, 0)")
         Dim shownNotUse As Boolean
         Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
             WhenShown(Of FormSpecEtc)(
                 Sub(f)
                     WhenShown(Of DialogSpecEtcByAttending)(
                         Sub(d)
-                            shownNotUse = Ctl(Of RadioButton)(d, "rbtn_not_use").Checked
-                            Ctl(Of RadioButton)(d, "rbtn_use").Checked = True
+                            shownNotUse = Member(Of RadioButton)(d, "rbtn_not_use").Checked
+                            Member(Of RadioButton)(d, "rbtn_use").Checked = True
                             Press(d, "btn_ok")
                         End Sub)
                     Press(f, "btn_spec_attending")
@@ -155,8 +155,8 @@ Public Class FeeMasterTests
     ''' dialog shows its not-licensed message; the use setting itself is still saved.</summary>
     <Fact>
     Public Sub SpecEtc_Point_ShowsNotLicensedAndSavesUse()
-        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING")
-        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, point_use) VALUES (1, 0)")
+        Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, point_use) VALUES (1, 0)")
         Dim message As String = Nothing
         Dim rewriteShown As Boolean = True
         Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
@@ -164,9 +164,9 @@ Public Class FeeMasterTests
                 Sub(f)
                     WhenShown(Of DialogSpecEtcPoint)(
                         Sub(d)
-                            message = Ctl(Of Label)(d, "lbl_msg2").Text
-                            rewriteShown = Ctl(Of Panel)(d, "pnl_rewrite").Visible
-                            Ctl(Of RadioButton)(d, "rbtn_use").Checked = True
+                            message = Member(Of Label)(d, "lbl_msg2").Text
+                            rewriteShown = Member(Of Panel)(d, "pnl_rewrite").Visible
+                            Member(Of RadioButton)(d, "rbtn_use").Checked = True
                             Press(d, "btn_ok")
                         End Sub)
                     Press(f, "btn_pt")
@@ -205,8 +205,8 @@ Public Class FeeMasterTests
     ''' hidden SELECT (no handling there); no row is written.</summary>
     <Fact>
     Public Sub HiddenText_StopsTheirScreens()
-        Exec("DELETE FROM MST_SPEC_ACCNT_SETTING")
-        Exec("INSERT INTO MST_SPEC_ACCNT_SETTING (id, tax_type) VALUES (1, 1)")
+        Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, tax_type) VALUES (1, 1)")
         Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecEtcTax)
         Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecPrtRcptProviso)
         Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecPrtStyle)

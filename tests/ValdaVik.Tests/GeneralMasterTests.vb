@@ -10,37 +10,37 @@ Public Class GeneralMasterTests
     End Sub
 
     Private Shared Function Box(Of T)(f As Form, name As String) As T
-        Return ScreenDriver.Member(Of T)(f, name)
+        Return Member(Of T)(f, name)
     End Function
 
     <Fact>
     Public Sub Reserve_Labels_AddEditDeleteAndSave()
-        ScreenDriver.Sql("DELETE FROM MST_RESERVE_LABEL")
-        ScreenDriver.Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 1, N'初診', 0, 1)")
-        ScreenDriver.Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 2, N'再診', 0, 2)")
+        Sql("DELETE FROM MST_RESERVE_LABEL")
+        Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 1, N'初診', 0, 1)")
+        Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 2, N'再診', 0, 2)")
         Dim listed As Integer = 0
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormReserve)(Sub(f)
-                                               ScreenDriver.Press(f, "btn_reserve_label")
-                                               ScreenDriver.Press(f, "btn_close")
+                                               Press(f, "btn_reserve_label")
+                                               Press(f, "btn_close")
                                            End Sub)
             Dim addEdit As Integer = 0
             d.On(Of ValdaVik.DialogReserveLabel)(Sub(f)
                                                       Dim grid = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_rsvlbl")
                                                       listed = grid.Rows.Count - grid.Rows.Fixed
-                                                      ScreenDriver.Press(f, "btn_rsvlbl_add")
+                                                      Press(f, "btn_rsvlbl_add")
                                                       grid.Row = grid.Rows.Fixed
-                                                      ScreenDriver.Press(f, "btn_rsvlbl_edit")
+                                                      Press(f, "btn_rsvlbl_edit")
                                                       grid.Row = grid.Rows.Fixed + 1
                                                       d.Answers.Enqueue(DialogResult.OK)
-                                                      ScreenDriver.Press(f, "btn_rsvlbl_delete")
+                                                      Press(f, "btn_rsvlbl_delete")
                                                       d.Answers.Enqueue(DialogResult.Yes)
-                                                      ScreenDriver.Press(f, "btn_ok")
+                                                      Press(f, "btn_ok")
                                                   End Sub)
             d.Steps(GetType(ValdaVik.DialogReserveLabelAddEdit)) = Sub(f)
                                                                        addEdit += 1
                                                                        Box(Of TextBox)(f, "tbx_rsvlbl_name").Text = If(addEdit = 1, "手術", "初診(改)")
-                                                                       ScreenDriver.Press(f, "btn_ok")
+                                                                       Press(f, "btn_ok")
                                                                    End Sub
             d.RunHandler(main, "btn_YoyakuShochi1_Click")
             Assert.Empty(d.Errors)
@@ -48,75 +48,75 @@ Public Class GeneralMasterTests
         End Using
         Assert.Equal(2, listed)
         ' The labels are written back in their order, behind the fixed row (no 0) every save writes.
-        Assert.Equal(1L, ScreenDriver.Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 1 AND name = N'初診(改)' AND sort_no = 1"))
-        Assert.Equal(0L, ScreenDriver.Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE name = N'再診'"))
-        Assert.Equal(1L, ScreenDriver.Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 3 AND name = N'手術' AND sort_no = 2"))
-        Assert.Equal(1L, ScreenDriver.Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 0"))
+        Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 1 AND name = N'初診(改)' AND sort_no = 1"))
+        Assert.Equal(0L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE name = N'再診'"))
+        Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 3 AND name = N'手術' AND sort_no = 2"))
+        Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 0"))
     End Sub
 
     <Fact>
     Public Sub Reserve_Dates_SavesTheEffectiveMonths()
-        ScreenDriver.Sql("DELETE FROM MST_GENERAL WHERE INTEGER_NO = 'PRLM_EFFECTIVE_MONTHS'")
-        ScreenDriver.Sql("INSERT INTO MST_GENERAL (INTEGER_NO, SYS_INT) VALUES ('PRLM_EFFECTIVE_MONTHS', 6)")
+        Sql("DELETE FROM MST_GENERAL WHERE INTEGER_NO = 'PRLM_EFFECTIVE_MONTHS'")
+        Sql("INSERT INTO MST_GENERAL (INTEGER_NO, SYS_INT) VALUES ('PRLM_EFFECTIVE_MONTHS', 6)")
         Dim shown As Decimal = 0
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormReserve)(Sub(f)
-                                               ScreenDriver.Press(f, "btn_reserve_dates")
-                                               ScreenDriver.Press(f, "btn_close")
+                                               Press(f, "btn_reserve_dates")
+                                               Press(f, "btn_close")
                                            End Sub)
             d.On(Of ValdaVik.DialogReserveDates)(Sub(f)
                                                       Dim months = Box(Of NumericUpDown)(f, "updown_effective_dates")
                                                       shown = months.Value
                                                       months.Value = 12
                                                       d.Answers.Enqueue(DialogResult.Yes)
-                                                      ScreenDriver.Press(f, "btn_ok")
+                                                      Press(f, "btn_ok")
                                                   End Sub)
             d.RunHandler(main, "btn_YoyakuShochi1_Click")
             Assert.Empty(d.Errors)
         End Using
         Assert.Equal(6D, shown)
-        Assert.Equal(12L, ScreenDriver.Value("SELECT SYS_INT FROM MST_GENERAL WHERE INTEGER_NO = 'PRLM_EFFECTIVE_MONTHS'"))
+        Assert.Equal(12L, Value("SELECT SYS_INT FROM MST_GENERAL WHERE INTEGER_NO = 'PRLM_EFFECTIVE_MONTHS'"))
     End Sub
 
     <Fact>
     Public Sub Etc_DeadLost_EditsTheStoredNames()
-        ScreenDriver.Sql("DELETE FROM MST_DEAD_LOST")
-        ScreenDriver.Sql("INSERT INTO MST_DEAD_LOST (dead, lost, adopt) VALUES (N'死亡', N'紛失', N'譲渡')")
+        Sql("DELETE FROM MST_DEAD_LOST")
+        Sql("INSERT INTO MST_DEAD_LOST (dead, lost, adopt) VALUES (N'死亡', N'紛失', N'譲渡')")
         Dim shown As String = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormEtc)(Sub(f)
-                                           ScreenDriver.Press(f, "btn_dead_disp")
-                                           ScreenDriver.Press(f, "btn_close")
+                                           Press(f, "btn_dead_disp")
+                                           Press(f, "btn_close")
                                        End Sub)
             d.On(Of ValdaVik.DialogEtcDeadDisp)(Sub(f)
                                                      shown = Box(Of TextBox)(f, "tbx_dead").Text & "/" & Box(Of TextBox)(f, "tbx_adopt").Text
                                                      Box(Of TextBox)(f, "tbx_dead").Text = "永眠"
                                                      d.Answers.Enqueue(DialogResult.OK)
-                                                     ScreenDriver.Press(f, "btn_ok")
+                                                     Press(f, "btn_ok")
                                                  End Sub)
             d.RunHandler(main, "btn_Etc6_Click")
             Assert.Empty(d.Errors)
         End Using
         Assert.Equal("死亡/譲渡", shown)
-        Assert.Equal("永眠", ScreenDriver.Value("SELECT dead FROM MST_DEAD_LOST"))
-        Assert.Equal("紛失", ScreenDriver.Value("SELECT lost FROM MST_DEAD_LOST"))
+        Assert.Equal("永眠", Value("SELECT dead FROM MST_DEAD_LOST"))
+        Assert.Equal("紛失", Value("SELECT lost FROM MST_DEAD_LOST"))
     End Sub
 
     <Fact>
     Public Sub Etc_Option_SavesTheOptionText()
-        ScreenDriver.Sql("DELETE FROM MST_SYSTEM")
-        ScreenDriver.Sql("INSERT INTO MST_SYSTEM (etc_option) VALUES (N'[A]')")
+        Sql("DELETE FROM MST_SYSTEM")
+        Sql("INSERT INTO MST_SYSTEM (etc_option) VALUES (N'[A]')")
         Dim shown As String = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormEtc)(Sub(f)
-                                           ScreenDriver.Press(f, "btn_option")
-                                           ScreenDriver.Press(f, "btn_close")
+                                           Press(f, "btn_option")
+                                           Press(f, "btn_close")
                                        End Sub)
             d.On(Of ValdaVik.DialogEtcOption)(Sub(f)
                                                    shown = Box(Of TextBox)(f, "tbx_ini").Text
                                                    Box(Of TextBox)(f, "tbx_ini").Text = "[A]" & vbCrLf & "B=it's"
                                                    d.Answers.Enqueue(DialogResult.OK)
-                                                   ScreenDriver.Press(f, "btn_ok")
+                                                   Press(f, "btn_ok")
                                                End Sub)
             d.RunHandler(main, "btn_Etc6_Click")
             ' Saved; then the folder step looks for its section by a name that is hidden text
@@ -124,45 +124,45 @@ Public Class GeneralMasterTests
             Assert.Contains("GetExcelFormatJuyodo", DirectCast(d.Errors.Single(), ArgumentNullException).StackTrace)
         End Using
         Assert.Equal("[A]", shown)
-        Assert.Equal("[A]" & vbCrLf & "B=it's", ScreenDriver.Value("SELECT etc_option FROM MST_SYSTEM"))
+        Assert.Equal("[A]" & vbCrLf & "B=it's", Value("SELECT etc_option FROM MST_SYSTEM"))
     End Sub
 
     <Fact>
     Public Sub Etc_Era_TakesTheCalendarDayAndSaves()
-        ScreenDriver.Sql("DELETE FROM MST_GENERAL WHERE FLAG = 11")
+        Sql("DELETE FROM MST_GENERAL WHERE FLAG = 11")
         Dim picked As String = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormEtc)(Sub(f)
                                            ' The era button is hidden in the designer; its handler is run as a click would.
                                            ScreenDriver.Handler(f, "btn_era_Click")
-                                           ScreenDriver.Press(f, "btn_close")
+                                           Press(f, "btn_close")
                                        End Sub)
             d.On(Of ValdaVik.DialogEtcEra)(Sub(f)
                                                 Box(Of TextBox)(f, "tbx_era_name").Text = "令和"
-                                                ScreenDriver.Press(f, "btn_calendar")
+                                                Press(f, "btn_calendar")
                                                 Dim calendar = Application.OpenForms.OfType(Of ValdaVik.FormCalendarEra)().Single()
                                                 Box(Of Calender.Peaks_Calendar7)(calendar, "pkscal").SelectedDay = "2019/05/01"
-                                                ScreenDriver.Press(calendar, "btn_ok")
+                                                Press(calendar, "btn_ok")
                                                 ' The calendar hides itself and closes when it loses activation. Xvfb has no
                                                 ' window manager to deactivate it, so its Deactivate handler is run as Windows does.
-                                                Assert.True(ScreenDriver.Member(Of Boolean)(calendar, "DialogOK"))
+                                                Assert.True(Member(Of Boolean)(calendar, "DialogOK"))
                                                 ScreenDriver.Handler(calendar, "FormSelectTimePeriod_Deactivate")
                                                 picked = Box(Of TextBox)(f, "tbx_era_date").Text
                                                 d.Answers.Enqueue(DialogResult.OK)
-                                                ScreenDriver.Press(f, "btn_ok")
+                                                Press(f, "btn_ok")
                                             End Sub)
             d.RunHandler(main, "btn_Etc6_Click")
             Assert.Empty(d.Errors)
         End Using
         Assert.Equal("2019/05/01", picked)
-        Assert.Equal("令和", ScreenDriver.Value("SELECT NAME FROM MST_GENERAL WHERE FLAG = 11"))
-        Assert.Equal("2019/05/01", ScreenDriver.Value("SELECT NUM_1 FROM MST_GENERAL WHERE FLAG = 11"))
+        Assert.Equal("令和", Value("SELECT NAME FROM MST_GENERAL WHERE FLAG = 11"))
+        Assert.Equal("2019/05/01", Value("SELECT NUM_1 FROM MST_GENERAL WHERE FLAG = 11"))
     End Sub
 
     <Fact>
     Public Sub MoviePath_MakesTheFolderAndStopsAtItsHiddenUpdate()
-        ScreenDriver.Sql("DELETE FROM MST_MOVIE")
-        ScreenDriver.Sql("INSERT INTO MST_MOVIE (MOVIE_PATH) VALUES (N'C:\movie')")
+        Sql("DELETE FROM MST_MOVIE")
+        Sql("INSERT INTO MST_MOVIE (MOVIE_PATH) VALUES (N'C:\movie')")
         Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "movie-" & Guid.NewGuid().ToString("N"))
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             Dim result As DialogResult = DialogResult.None
@@ -173,9 +173,9 @@ Public Class GeneralMasterTests
                                                      ' The reserved folder names it checks against are hidden text.
                                                  End Try
                                                  d.Answers.Enqueue(DialogResult.OK)
-                                                 ScreenDriver.Press(f, "btn_ok")
+                                                 Press(f, "btn_ok")
                                                  result = f.DialogResult
-                                                 ScreenDriver.Press(f, "btn_cancel")
+                                                 Press(f, "btn_cancel")
                                              End Sub)
             d.RunHandler(main, "btn_Etc3_Click")
             ' Load reads the row, but the column name is hidden text; the update's SQL is too, so it
@@ -186,7 +186,7 @@ Public Class GeneralMasterTests
         End Using
         Assert.True(System.IO.Directory.Exists(folder))
         System.IO.Directory.Delete(folder)
-        Assert.Equal("C:\movie", ScreenDriver.Value("SELECT MOVIE_PATH FROM MST_MOVIE"))
+        Assert.Equal("C:\movie", Value("SELECT MOVIE_PATH FROM MST_MOVIE"))
     End Sub
 
     <Fact>

@@ -37,7 +37,7 @@ Public Class LabAndPrintTests
             driver.On("FormPrintPreview", Sub(f)
                                               Dim ctl = f.GetType().GetProperty("C1PrintPreviewControl1", Flags).GetValue(f)
                                               Dim pane = ctl.GetType().GetProperty("PreviewPane").GetValue(ctl)
-                                              pages = DirectCast(L16.Field(pane, "_pages"), List(Of Drawing.Image))
+                                              pages = DirectCast(Member(Of Object)(pane, "_pages"), List(Of Drawing.Image))
                                               f.Close()
                                           End Sub)
             ' Shown reads the printers' paper names against a maker's name that is hidden text (W.ap): choosing
@@ -73,16 +73,16 @@ Public Class LabAndPrintTests
 
     <Fact>
     Public Sub KensaAgeType_SavesTheAgeBoundsFromTheTypicalScreen()
-        L16.Sql("DELETE FROM MST_BLOOD_EXAM_GENERAL")
-        L16.Sql("INSERT INTO MST_BLOOD_EXAM_GENERAL (YEARS_PUPPY_KITTY, YEARS_GERIATRIC) VALUES (@p0, @p1)", 1, 7)
+        Sql("DELETE FROM MST_BLOOD_EXAM_GENERAL")
+        Sql("INSERT INTO MST_BLOOD_EXAM_GENERAL (YEARS_PUPPY_KITTY, YEARS_GERIATRIC) VALUES (@p0, @p1)", 1, 7)
         Dim shown As String = Nothing
         Using typical As New ValdaVik.FormBloodExamTypical, driver As New L16.ModalDriver(20)
             driver.Answer(DialogResult.OK)
             driver.On("DialogKensaAgeType", Sub(f)
-                                                shown = L16.Ctl(Of TextBox)(f, "tbx_puppykitty").Text & "/" & L16.Ctl(Of TextBox)(f, "tbx_geriatric").Text
-                                                L16.Ctl(Of TextBox)(f, "tbx_puppykitty").Text = "2"
-                                                L16.Ctl(Of TextBox)(f, "tbx_geriatric").Text = "9"
-                                                L16.Ctl(Of Button)(f, "btn_ok").PerformClick()
+                                                shown = Member(Of TextBox)(f, "tbx_puppykitty").Text & "/" & Member(Of TextBox)(f, "tbx_geriatric").Text
+                                                Member(Of TextBox)(f, "tbx_puppykitty").Text = "2"
+                                                Member(Of TextBox)(f, "tbx_geriatric").Text = "9"
+                                                Member(Of Button)(f, "btn_ok").PerformClick()
                                             End Sub)
             L16.CallWith(typical, "btn_age_Click", typical, EventArgs.Empty)
             Assert.Empty(driver.Errors)
@@ -91,24 +91,24 @@ Public Class LabAndPrintTests
             CloseNotices()
         End Using
         Assert.Equal("1/7", shown)
-        Assert.Equal(2L, CLng(L16.Scalar("SELECT YEARS_PUPPY_KITTY FROM MST_BLOOD_EXAM_GENERAL")))
-        Assert.Equal(9L, CLng(L16.Scalar("SELECT YEARS_GERIATRIC FROM MST_BLOOD_EXAM_GENERAL")))
+        Assert.Equal(2L, CLng(Value("SELECT YEARS_PUPPY_KITTY FROM MST_BLOOD_EXAM_GENERAL")))
+        Assert.Equal(9L, CLng(Value("SELECT YEARS_GERIATRIC FROM MST_BLOOD_EXAM_GENERAL")))
     End Sub
 
     <Fact>
     Public Sub KensaUser_SavesTheExaminersFromTheTypicalScreen()
-        L16.Sql("DELETE FROM MST_BLOOD_EXAM_USER")
+        Sql("DELETE FROM MST_BLOOD_EXAM_USER")
         For i = 1 To 4
-            L16.Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, @p2, @p3)", i, "user" & i, "", If(i = 1, 1, 0))
+            Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, @p2, @p3)", i, "user" & i, "", If(i = 1, 1, 0))
         Next
         Dim shown As String = Nothing
         Using typical As New ValdaVik.FormBloodExamTypical, driver As New L16.ModalDriver(20)
             driver.Answer(DialogResult.Yes)
             driver.On("DialogKensaUser", Sub(f)
-                                             shown = L16.Ctl(Of TextBox)(f, "tbx_name1").Text & "/" & L16.Ctl(Of TextBox)(f, "tbx_name2").Enabled.ToString()
-                                             L16.Ctl(Of TextBox)(f, "tbx_name1").Text = "Dr. Berg"
-                                             L16.Ctl(Of CheckBox)(f, "cbx_is_use3").Checked = True
-                                             L16.Ctl(Of Button)(f, "btn_ok").PerformClick()
+                                             shown = Member(Of TextBox)(f, "tbx_name1").Text & "/" & Member(Of TextBox)(f, "tbx_name2").Enabled.ToString()
+                                             Member(Of TextBox)(f, "tbx_name1").Text = "Dr. Berg"
+                                             Member(Of CheckBox)(f, "cbx_is_use3").Checked = True
+                                             Member(Of Button)(f, "btn_ok").PerformClick()
                                          End Sub)
             L16.CallWith(typical, "btn_user_Click", typical, EventArgs.Empty)
             Assert.Empty(driver.Errors)
@@ -117,39 +117,39 @@ Public Class LabAndPrintTests
             CloseNotices()
         End Using
         Assert.Equal("user1/False", shown)
-        Assert.Equal("Dr. Berg", CStr(L16.Scalar("SELECT name1 FROM MST_BLOOD_EXAM_USER WHERE no = 1")))
-        Assert.True(CBool(L16.Scalar("SELECT is_use FROM MST_BLOOD_EXAM_USER WHERE no = 3")))
-        Assert.False(CBool(L16.Scalar("SELECT is_use FROM MST_BLOOD_EXAM_USER WHERE no = 2")))
+        Assert.Equal("Dr. Berg", CStr(Value("SELECT name1 FROM MST_BLOOD_EXAM_USER WHERE no = 1")))
+        Assert.True(CBool(Value("SELECT is_use FROM MST_BLOOD_EXAM_USER WHERE no = 3")))
+        Assert.False(CBool(Value("SELECT is_use FROM MST_BLOOD_EXAM_USER WHERE no = 2")))
     End Sub
 
     <Fact>
     Public Sub KensaItems_LoadStopsAtTheHiddenExaminerColumns()
-        L16.Sql("DELETE FROM MST_BLOOD_EXAM_USER")
+        Sql("DELETE FROM MST_BLOOD_EXAM_USER")
         For i = 1 To 4
-            L16.Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, '', 1)", i, "user" & i)
+            Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, '', 1)", i, "user" & i)
         Next
         ' FormBloodExamTypical opens the item screen plainly when no temporary data exists.
         Using items As New ValdaVik.FormKensaItems
             Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(items, "FormKensaItems_Load", items, EventArgs.Empty))
             ' The examiner title column (W.ap) is hidden text: LoadData stops reading the profile rows.
             Assert.IsType(Of ArgumentNullException)(ex.InnerException)
-            Assert.Equal(4, DirectCast(L16.Field(items, "blood_exam_user"), DataTable).Rows.Count)
+            Assert.Equal(4, DirectCast(Member(Of Object)(items, "blood_exam_user"), DataTable).Rows.Count)
         End Using
     End Sub
 
     <Fact>
     Public Sub KensaFormat_ListsTheFormatsAndItsNewFormatListUnfolds()
-        L16.Sql("DELETE FROM MST_BLOOD_EXAM_FORMAT")
-        L16.Sql("INSERT INTO MST_BLOOD_EXAM_FORMAT (CRC_KEY, ITEM_KEY, INTERNAL_FORMAT_NUM) VALUES (7, 1, 1)")
+        Sql("DELETE FROM MST_BLOOD_EXAM_FORMAT")
+        Sql("INSERT INTO MST_BLOOD_EXAM_FORMAT (CRC_KEY, ITEM_KEY, INTERNAL_FORMAT_NUM) VALUES (7, 1, 1)")
         Using format As New ValdaVik.FormKensaFormat
             ' Load reads the formats with their plain join.
             L16.CallWith(format, "FormKensaFormat_Load", format, EventArgs.Empty)
-            Assert.Equal(1, DirectCast(L16.Field(format, "_dt"), DataTable).Rows.Count)
+            Assert.Equal(1, DirectCast(Member(Of Object)(format, "_dt"), DataTable).Rows.Count)
             ' Shown sorts them by columns whose names are hidden text (W.ap): it stops there.
             Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(format, "FormKensaFormat_Shown", format, EventArgs.Empty))
             Assert.IsType(Of ArgumentNullException)(ex.InnerException)
             ' The arrow part of the new-format button opens the choice list, which unfolds from 5 px on its timer.
-            Dim button = L16.Ctl(Of Button)(format, "ddbtn_new_format")
+            Dim button = Member(Of Button)(format, "ddbtn_new_format")
             L16.CallWith(format, "btn_new_format_MouseClick", button, New MouseEventArgs(MouseButtons.Left, 1, button.Width - 5, 5, 0))
             Dim list = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "DropDownItemKensa")
             Dim until = Date.Now.AddSeconds(5)
@@ -183,7 +183,7 @@ Public Class LabAndPrintTests
             ' raises SelChange, whose comment filter is hidden text (W.ap): the handler stops there.
             Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(comment, "FormDmComment_Load", comment, EventArgs.Empty))
             Assert.IsType(Of SyntaxErrorException)(stop1.InnerException)
-            Dim grid = L16.Ctl(Of C1.Win.C1FlexGrid.C1FlexGrid)(comment, "c1fg_type")
+            Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(comment, "c1fg_type")
             Assert.Equal(grid.Rows.Fixed + 6, grid.Rows.Count)
             ' A click on the fourth kind selects it through the grid's own events.
             Dim before As Integer = 0
@@ -213,7 +213,7 @@ Public Class LabAndPrintTests
             ' The layout file's name is hidden text, so Load finds no file, warns and closes.
             L16.CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
             Assert.Equal(1, driver.Messages.Count)
-            Assert.Equal(0, DirectCast(L16.Field(card, "m_table1"), DataTable).Rows.Count)
+            Assert.Equal(0, DirectCast(Member(Of Object)(card, "m_table1"), DataTable).Rows.Count)
         End Using
     End Sub
 
@@ -222,9 +222,9 @@ Public Class LabAndPrintTests
         Using ins As New ValdaVik.FormIns
             L16.CallWith(ins, "Form_Load", ins, EventArgs.Empty)
             ' No edition in the registry: the edition check leaves all three insurers.
-            Assert.True(L16.Ctl(Of Button)(ins, "btn_anicom").Enabled)
-            Assert.True(L16.Ctl(Of Button)(ins, "btn_ipet").Enabled)
-            Assert.True(L16.Ctl(Of Button)(ins, "btn_pf").Enabled)
+            Assert.True(Member(Of Button)(ins, "btn_anicom").Enabled)
+            Assert.True(Member(Of Button)(ins, "btn_ipet").Enabled)
+            Assert.True(Member(Of Button)(ins, "btn_pf").Enabled)
             Using dialog As New ValdaVik.DialogIns(ValdaVik.FormIns.InsType.Anicom)
                 Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(dialog, "DialogIns_Load", dialog, EventArgs.Empty))
                 Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)

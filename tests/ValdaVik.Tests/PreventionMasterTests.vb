@@ -27,26 +27,26 @@ Public Class PreventionMasterTests
 
     <Fact>
     Public Sub Rabies_ProductNames_AddEditSave_ThenReadBackWhenOpenedAgain()
-        ScreenDriver.Sql("DELETE FROM PvntKyoken_ProductName")
-        ScreenDriver.Sql("INSERT INTO PvntKyoken_ProductName (ProductName, Seq) VALUES ('Rabivac', 1), ('Nobivac', 2)")
+        Sql("DELETE FROM PvntKyoken_ProductName")
+        Sql("INSERT INTO PvntKyoken_ProductName (ProductName, Seq) VALUES ('Rabivac', 1), ('Nobivac', 2)")
         Dim listed As String() = Nothing
         Using main As New FormMain, d As New ScreenDriver
             Dim typed As New Queue(Of String)({"Rabisin", "Rabivac N"})
             d.On(Of FormPvntKyoken)(Sub(f)
-                                        ScreenDriver.Press(f, "btn_product_name")
+                                        Press(f, "btn_product_name")
                                         f.Close()
                                     End Sub)
             d.On(Of DialogPvntKyokenProductNameAddEdit)(Sub(a)
-                                                            ScreenDriver.Member(Of TextBox)(a, "tbx_product_name").Text = typed.Dequeue()
-                                                            ScreenDriver.Press(a, "btn_ok")
+                                                            Member(Of TextBox)(a, "tbx_product_name").Text = typed.Dequeue()
+                                                            Press(a, "btn_ok")
                                                         End Sub)
             d.On(Of DialogPvntKyokenProductName)(Sub(p)
-                                                     Dim grid = ScreenDriver.Member(Of C1FlexGrid)(p, "c1fg")
+                                                     Dim grid = Member(Of C1FlexGrid)(p, "c1fg")
                                                      listed = GridColumn(grid, "ProductName")
-                                                     ScreenDriver.Press(p, "btn_add_item")
+                                                     Press(p, "btn_add_item")
                                                      grid.Row = grid.Rows.Fixed
-                                                     ScreenDriver.Press(p, "btn_edit_item")
-                                                     ScreenDriver.Press(p, "btn_ok")
+                                                     Press(p, "btn_edit_item")
+                                                     Press(p, "btn_ok")
                                                  End Sub)
             d.Answers.Enqueue(DialogResult.Yes)
             d.RunHandler(main, "btn_YoyakuShochi5_Click")
@@ -59,12 +59,12 @@ Public Class PreventionMasterTests
         ' SELECT, shown in its grid).
         Using main As New FormMain, d As New ScreenDriver
             d.On(Of FormPvntKyoken)(Sub(f)
-                                        ScreenDriver.Press(f, "btn_product_name")
+                                        Press(f, "btn_product_name")
                                         f.Close()
                                     End Sub)
             d.On(Of DialogPvntKyokenProductName)(Sub(p)
-                                                     listed = GridColumn(ScreenDriver.Member(Of C1FlexGrid)(p, "c1fg"), "ProductName")
-                                                     ScreenDriver.Press(p, "btn_cancel")
+                                                     listed = GridColumn(Member(Of C1FlexGrid)(p, "c1fg"), "ProductName")
+                                                     Press(p, "btn_cancel")
                                                  End Sub)
             d.RunHandler(main, "btn_YoyakuShochi5_Click")
             Assert.Empty(Origins(d))
@@ -74,29 +74,29 @@ Public Class PreventionMasterTests
 
     <Fact>
     Public Sub PrtSetting_AntibodyTestComments_AddEditDeleteSave()
-        ScreenDriver.Sql("DELETE FROM MST_PVNT_PRT_ABT_CO")
-        ScreenDriver.Sql("INSERT INTO MST_PVNT_PRT_ABT_CO (abt_lang_code, abotype, abt_nr) VALUES ('FIV', 'ELISA', 1), ('FeLV old', 'PCR', 2)")
+        Sql("DELETE FROM MST_PVNT_PRT_ABT_CO")
+        Sql("INSERT INTO MST_PVNT_PRT_ABT_CO (abt_lang_code, abotype, abt_nr) VALUES ('FIV', 'ELISA', 1), ('FeLV old', 'PCR', 2)")
         Dim listed As String() = Nothing
         Using main As New FormMain, d As New ScreenDriver
             Dim typed As New Queue(Of String)({"FeLV", "FIV 2"})
             d.On(Of FormPvntPrtSetting)(Sub(f)
-                                            ScreenDriver.Press(f, "btn_abt_co")
+                                            Press(f, "btn_abt_co")
                                             f.Close()
                                         End Sub)
             d.On(Of DialogPvntAntibodyTestCoAddEdit)(Sub(a)
-                                                         ScreenDriver.Member(Of TextBox)(a, "tbx_name").Text = typed.Dequeue()
-                                                         ScreenDriver.Member(Of TextBox)(a, "tbx_type").Text = "ELISA"
-                                                         ScreenDriver.Press(a, "btn_ok")
+                                                         Member(Of TextBox)(a, "tbx_name").Text = typed.Dequeue()
+                                                         Member(Of TextBox)(a, "tbx_type").Text = "ELISA"
+                                                         Press(a, "btn_ok")
                                                      End Sub)
             d.On(Of DialogPvntPrtAntibodyTestCo)(Sub(p)
-                                                     Dim grid = ScreenDriver.Member(Of C1FlexGrid)(p, "c1fg_abt_co")
+                                                     Dim grid = Member(Of C1FlexGrid)(p, "c1fg_abt_co")
                                                      listed = GridColumn(grid, "abt_name")
-                                                     ScreenDriver.Press(p, "btn_add_item")
+                                                     Press(p, "btn_add_item")
                                                      grid.Row = grid.Rows.Fixed
-                                                     ScreenDriver.Press(p, "btn_edit_item")
+                                                     Press(p, "btn_edit_item")
                                                      grid.Row = grid.Rows.Fixed + 1
-                                                     ScreenDriver.Press(p, "btn_delete_item")
-                                                     ScreenDriver.Press(p, "btn_ok")
+                                                     Press(p, "btn_delete_item")
+                                                     Press(p, "btn_ok")
                                                  End Sub)
             d.Answers.Enqueue(DialogResult.OK)
             d.Answers.Enqueue(DialogResult.Yes)
@@ -112,7 +112,7 @@ Public Class PreventionMasterTests
     Private Shared Function Run(handler As String, screen As Type, button As String, dialog As Type, Optional onDialog As Action(Of Form) = Nothing) As String()
         Using main As New FormMain, d As New ScreenDriver
             d.Steps(screen) = Sub(f)
-                                  If button <> "" Then ScreenDriver.Press(f, button)
+                                  If button <> "" Then Press(f, button)
                                   f.Close()
                               End Sub
             If dialog IsNot Nothing Then
@@ -128,22 +128,22 @@ Public Class PreventionMasterTests
 
     <Fact>
     Public Sub Vaccines_ReadTheRowsAndStopAtHiddenText_AddEditShowsFee()
-        ScreenDriver.Sql("DELETE FROM MST_PVNT_VACCINE")
-        ScreenDriver.Sql("INSERT INTO MST_PVNT_VACCINE (vaccine_id, vaccine_name, period, use_flg, period_unit, remarks, vactype, sort_no) VALUES (1, 'DHPPi', 12, 1, 'M', '', 1, 1)")
+        Sql("DELETE FROM MST_PVNT_VACCINE")
+        Sql("INSERT INTO MST_PVNT_VACCINE (vaccine_id, vaccine_name, period, use_flg, period_unit, remarks, vactype, sort_no) VALUES (1, 'DHPPi', 12, 1, 'M', '', 1, 1)")
         Dim read As Integer = -1, after As Integer = -1, label As String = Nothing, addError As Exception = Nothing
         Dim met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_pvnt", GetType(DialogPvntVaccine),
                       Sub(f)
-                          Dim table = ScreenDriver.Member(Of DataTable)(f, "n_dt_mst_pvnt_vaccine")
+                          Dim table = Member(Of DataTable)(f, "n_dt_mst_pvnt_vaccine")
                           read = table.Rows.Count
                           ' The add dialog as the add button opens it, on the list's working table.
                           Using add As New DialogPvntVaccineAddEdit(table, "", Nothing)
                               add.Show(f)
-                              ScreenDriver.Member(Of Label)(add, "lbl_ryokin_name").Text = "stale"
-                              ScreenDriver.Member(Of TextBox)(add, "tbx_ryokin_no").Text = "10001"
-                              label = ScreenDriver.Member(Of Label)(add, "lbl_ryokin_name").Text
-                              ScreenDriver.Member(Of TextBox)(add, "tbx_name").Text = "Rabies"
+                              Member(Of Label)(add, "lbl_ryokin_name").Text = "stale"
+                              Member(Of TextBox)(add, "tbx_ryokin_no").Text = "10001"
+                              label = Member(Of Label)(add, "lbl_ryokin_name").Text
+                              Member(Of TextBox)(add, "tbx_name").Text = "Rabies"
                               Try
-                                  ScreenDriver.Press(add, "btn_ok")
+                                  Press(add, "btn_ok")
                               Catch ex As Exception
                                   addError = ex
                               End Try
@@ -185,12 +185,12 @@ Public Class PreventionMasterTests
     Public Sub Rabies_HealthCentresPostponeManufacturers_StopAtHiddenText()
         Dim rows As Integer = -1
         Dim met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_hc", GetType(DialogPvntKyoken),
-                      Sub(f) rows = ScreenDriver.Member(Of DataTable)(f, "mdt_hc_data").Rows.Count)
+                      Sub(f) rows = Member(Of DataTable)(f, "mdt_hc_data").Rows.Count)
         ' The SELECT is hidden text: Load's catch leaves the list empty.
         Assert.Empty(met)
         Assert.Equal(0, rows)
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_manufacturer", GetType(DialogPvntKyokenManufacturer),
-                  Sub(f) rows = ScreenDriver.Member(Of DataTable)(f, "dt").Rows.Count)
+                  Sub(f) rows = Member(Of DataTable)(f, "dt").Rows.Count)
         Assert.Empty(met)
         Assert.Equal(0, rows)
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_postpone_reason", GetType(DialogPvntKyokenPostpone))
@@ -199,8 +199,8 @@ Public Class PreventionMasterTests
 
     <Fact>
     Public Sub PrtSetting_StyleAndFilariaCatRabiesComments_StopAtHiddenText()
-        ScreenDriver.Sql("DELETE FROM MST_PRT_SETTING; DELETE FROM MST_PRT_POS")
-        ScreenDriver.Sql("INSERT INTO MST_PRT_POS (sLocations) VALUES ('2,-1')")
+        Sql("DELETE FROM MST_PRT_SETTING; DELETE FROM MST_PRT_POS")
+        Sql("INSERT INTO MST_PRT_POS (sLocations) VALUES ('2,-1')")
         ' The style dialog's combo items are hidden text: its InitializeComponent (aaa) stops.
         Dim met = Run("btn_YoyakuShochi6_Click", GetType(FormPvntPrtSetting), "btn_prt_setting", Nothing)
         Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntPrtStyle.aaa"))

@@ -17,12 +17,12 @@ Public Class SystemMasterTests
         Using main As New ValdaVik.FormMain, d As New ModalDriver(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
             d.On(Of ValdaVik.FormNumberDisplay)(
                 Sub(f)
-                    udpEditable = I17.Ctl(Of Boolean)(f, "cantChange")
-                    I17.Ctl(Of RadioButton)(f, "rbtn_UDP_not_send").Checked = True
-                    I17.Ctl(Of RadioButton)(f, "rbtn_UDP_send").Checked = True
-                    I17.Ctl(Of Button)(f, "btn_ok").PerformClick()
+                    udpEditable = Member(Of Boolean)(f, "cantChange")
+                    Member(Of RadioButton)(f, "rbtn_UDP_not_send").Checked = True
+                    Member(Of RadioButton)(f, "rbtn_UDP_send").Checked = True
+                    Member(Of Button)(f, "btn_ok").PerformClick()
                     afterOk = f.DialogResult
-                    I17.Ctl(Of Button)(f, "btn_cancel").PerformClick()
+                    Member(Of Button)(f, "btn_cancel").PerformClick()
                 End Sub)
             Assert.Null(I17Events.Click(main, "btn_Etc7_Click"))
             ' Load reads MST_ND with hidden SQL (W.ap) and shows its message; after the confirm
@@ -41,37 +41,37 @@ Public Class SystemMasterTests
         Using form As New ValdaVik.FormNumberDisplay, d As New ModalDriver
             d.On(Of ValdaVik.DialogPortNoSetting)(
                 Sub(dlg)
-                    Dim current As String = I17.Ctl(Of String)(dlg, "_current_port_no")
+                    Dim current As String = Member(Of String)(dlg, "_current_port_no")
                     asked.Add(current)
                     ' COM1 to COM15 are listed. The row of the current port is chosen: a port in
                     ' use (this machine has no COM ports) is refused with a message and the dialog
                     ' stays open until Cancel; a free one is taken.
-                    Dim grid = I17.Ctl(Of C1.Win.C1FlexGrid.C1FlexGrid)(dlg, "c1fg")
+                    Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(dlg, "c1fg")
                     asked.Add(CStr(grid.Rows.Count))
                     grid.Row = CInt(current.Substring(3)) - 1
                     Dim free As Boolean = CBool(grid(grid.Row, "enable_tag"))
-                    I17.Ctl(Of Button)(dlg, "btn_ok").PerformClick()
+                    Member(Of Button)(dlg, "btn_ok").PerformClick()
                     asked.Add(CStr(free = (dlg.DialogResult = DialogResult.OK)))
                     If dlg.DialogResult = DialogResult.None Then
-                        I17.Ctl(Of Button)(dlg, "btn_cancel").PerformClick()
+                        Member(Of Button)(dlg, "btn_cancel").PerformClick()
                     End If
                 End Sub)
             form.Show()
-            I17.Ctl(Of Label)(form, "lbl_port_no1").Text = "COM3"
-            I17.Ctl(Of Label)(form, "lbl_aloha_port_no2").Text = "COM7"
+            Member(Of Label)(form, "lbl_port_no1").Text = "COM3"
+            Member(Of Label)(form, "lbl_aloha_port_no2").Text = "COM7"
             ' The aloha panel is hidden until an adapter is chosen, so the handler is called as the
             ' button's click would call it.
-            Assert.Null(I17Events.Click(form, "btn_port_no_Click", I17.Ctl(Of Button)(form, "btn_port_no")))
-            Assert.Null(I17Events.Click(form, "btn_port_no_Click", I17.Ctl(Of Button)(form, "btn_aloha_port2")))
+            Assert.Null(I17Events.Click(form, "btn_port_no_Click", Member(Of Button)(form, "btn_port_no")))
+            Assert.Null(I17Events.Click(form, "btn_port_no_Click", Member(Of Button)(form, "btn_aloha_port2")))
             Assert.Equal({"COM3", "15", "True", "COM7", "15", "True"}, asked.ToArray())
-            Assert.Equal("COM3", I17.Ctl(Of Label)(form, "lbl_port_no1").Text)
-            Assert.Equal("COM7", I17.Ctl(Of Label)(form, "lbl_aloha_port_no2").Text)
+            Assert.Equal("COM3", Member(Of Label)(form, "lbl_port_no1").Text)
+            Assert.Equal("COM7", Member(Of Label)(form, "lbl_aloha_port_no2").Text)
         End Using
     End Sub
 
     <Fact>
     Public Sub FriendList_OpensFromNumberDisplay_AndStopsAtItsHiddenFilterNames()
-        I17.Sql("INSERT INTO TBL_FRIEND (no, name1, yakuwari, jika1, jika2, rev, email1, email2, team, tel, tel_naisen) VALUES (1, 'A', '', '', '', '', '', '', '0', '', '')")
+        Sql("INSERT INTO TBL_FRIEND (no, name1, yakuwari, jika1, jika2, rev, email1, email2, team, tel, tel_naisen) VALUES (1, 'A', '', '', '', '', '', '', '0', '', '')")
         Using form As New ValdaVik.FormNumberDisplay, d As New ModalDriver
             form.Show()
             ' FormFriend's designer fills its filter list with hidden texts (W.ap msg243-247), so
@@ -111,7 +111,7 @@ Public Class SystemMasterTests
         End Using
         Using main As New ValdaVik.FormMain, d As New ModalDriver
             For Each button In {"btn_general_pw", "btn_security_pw"}
-                Dim ex = I17Events.Click(main, "btn_general_pw_Click", I17.Ctl(Of Button)(main, button))
+                Dim ex = I17Events.Click(main, "btn_general_pw_Click", Member(Of Button)(main, button))
                 Assert.NotNull(ex)
                 Assert.Contains("FormGeneralPw", ex.ToString())
             Next
@@ -147,9 +147,9 @@ Public Class SystemMasterTests
         Dim prescriptions As New DataTable
         Using dlg As New ValdaVik.DialogEkartePrescriptionAddEdit(prescriptions, New DataTable, New DataTable), d As New ModalDriver
             dlg.Show()
-            I17.Ctl(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
-            I17.Ctl(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
-            Assert.Equal("", I17.Ctl(Of Label)(dlg, "lbl_ryokin_name").Text)
+            Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
+            Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
+            Assert.Equal("", Member(Of Label)(dlg, "lbl_ryokin_name").Text)
             Dim ex = I17Events.Click(dlg, "btn_ok_Click")
             Assert.IsType(Of ArgumentNullException)(ex)
             Assert.Equal(DialogResult.None, dlg.DialogResult)

@@ -119,52 +119,8 @@ Public NotInheritable Class ScreenDriver
         Return If(TypeOf ex Is System.Reflection.TargetInvocationException AndAlso ex.InnerException IsNot Nothing, ex.InnerException, ex)
     End Function
 
-    ''' <summary>Runs plain SQL on the Clinic database (to lay out rows a test starts from).</summary>
-    Public Shared Sub Sql(text As String, ParamArray values As Object())
-        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
-            cn.Open()
-            Using cmd As New SqlClient.SqlCommand(text, cn)
-                For i = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>Reads one value back.</summary>
-    Public Shared Function Value(text As String) As Object
-        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
-            cn.Open()
-            Using cmd As New SqlClient.SqlCommand(text, cn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    ''' <summary>A private or friend field of a screen (its controls are Friend WithEvents properties).</summary>
-    Public Shared Function Member(Of T)(target As Object, name As String) As T
-        Dim flags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
-        Dim p = target.GetType().GetProperty(name, flags)
-        If p IsNot Nothing Then Return DirectCast(p.GetValue(target), T)
-        Dim ty As Type = target.GetType()
-        Do While ty IsNot Nothing
-            Dim f = ty.GetField(name, flags)
-            If f IsNot Nothing Then Return DirectCast(f.GetValue(target), T)
-            f = ty.GetField("_" & name, flags)
-            If f IsNot Nothing Then Return DirectCast(f.GetValue(target), T)
-            ty = ty.BaseType
-        Loop
-        Throw New MissingMemberException(target.GetType().Name, name)
-    End Function
-
-    ''' <summary>Presses a screen's button as a click does.</summary>
     ''' <summary>Runs a screen's click handler itself, for a button the screen keeps hidden.</summary>
     Public Shared Sub Handler(target As Object, name As String)
         target.GetType().GetMethod(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public).Invoke(target, {target, EventArgs.Empty})
-    End Sub
-
-    Public Shared Sub Press(target As Object, name As String)
-        Member(Of Button)(target, name).PerformClick()
     End Sub
 End Class

@@ -92,29 +92,6 @@ Public Module TestSupportIssue15
         End Sub
     End Class
 
-    ''' <summary>A designer control (Friend WithEvents) of a form, read by name.</summary>
-    Public Function Ctl(Of T)(form As Object, name As String) As T
-        Dim flags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
-        Dim prop = form.GetType().GetProperty(name, flags)
-        If prop IsNot Nothing Then Return CType(prop.GetValue(form), T)
-        Return CType(form.GetType().GetField(name, flags).GetValue(form), T)
-    End Function
-
-    ''' <summary>Presses a button of a form as a user does.</summary>
-    Public Sub Press(form As Object, name As String)
-        Ctl(Of Button)(form, name).PerformClick()
-    End Sub
-
-    ''' <summary>Runs SQL against the Clinic database (test data).</summary>
-    Public Sub Exec(sql As String)
-        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
-            cn.Open()
-            Using cmd As New SqlClient.SqlCommand(sql, cn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>Reads one table back (test check).</summary>
     Public Function Rows(sql As String) As DataTable
         Dim dt As New DataTable

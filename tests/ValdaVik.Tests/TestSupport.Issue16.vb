@@ -1,51 +1,11 @@
-''' <summary>What the lab, DM, insurance and print tests share: finding controls, calling handlers, driving dialogs.</summary>
+''' <summary>What the lab, DM, insurance and print tests share: calling handlers, driving dialogs.</summary>
 Public NotInheritable Class L16
-
-    ''' <summary>A control of the form by its designer name.</summary>
-    Public Shared Function Ctl(Of T As Control)(form As Control, name As String) As T
-        Return DirectCast(form.Controls.Find(name, True)(0), T)
-    End Function
 
     ''' <summary>Calls a private handler (sender, e) or method with the given arguments.</summary>
     Public Shared Function CallWith(target As Object, name As String, ParamArray args As Object()) As Object
         Dim flags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
         Dim m = target.GetType().GetMethods(flags).First(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
         Return m.Invoke(target, args)
-    End Function
-
-    ''' <summary>Reads a private field.</summary>
-    Public Shared Function Field(target As Object, name As String) As Object
-        Dim flags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
-        Dim t = target.GetType()
-        Do While t IsNot Nothing
-            Dim f = t.GetField(name, flags)
-            If f IsNot Nothing Then Return f.GetValue(target)
-            t = t.BaseType
-        Loop
-        Throw New MissingFieldException(name)
-    End Function
-
-    ''' <summary>Runs plain SQL with @p0, @p1 … on the Clinic database.</summary>
-    Public Shared Sub Sql(text As String, ParamArray values As Object())
-        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
-            cn.Open()
-            Using cmd As New SqlClient.SqlCommand(text, cn)
-                For i = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>Reads one value back.</summary>
-    Public Shared Function Scalar(text As String) As Object
-        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
-            cn.Open()
-            Using cmd As New SqlClient.SqlCommand(text, cn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
     End Function
 
     ''' <summary>

@@ -80,31 +80,6 @@ Public NotInheritable Class ModalDriver
     End Sub
 End Class
 
-''' <summary>Reads a form's control or field by name (the designer's fields are Friend).</summary>
-Public NotInheritable Class I17
-    Public Shared Function Ctl(Of T)(target As Object, name As String) As T
-        Dim t0 As Type = target.GetType()
-        Do While t0 IsNot Nothing
-            Dim f = t0.GetField(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return CType(f.GetValue(target), T)
-            Dim p = t0.GetProperty(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return CType(p.GetValue(target), T)
-            t0 = t0.BaseType
-        Loop
-        Throw New MissingMemberException(target.GetType().Name, name)
-    End Function
-
-    ''' <summary>Runs SQL against the Clinic database through SqlClient (seeding rows).</summary>
-    Public Shared Sub Sql(sql As String)
-        Using cn As New SqlClient.SqlConnection(Peaks.Common64.Connection.GetConnectionString("Clinic", ""))
-            cn.Open()
-            Using cmd As New SqlClient.SqlCommand(sql, cn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-End Class
-
 ''' <summary>Calls a form's event handlers and protected event raisers by name.</summary>
 Public NotInheritable Class I17Events
     Private Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
