@@ -20,21 +20,21 @@ Public Class StartTests
 
     <Fact>
     Public Sub LoginDisp_RefusesWithoutRegistration()
-        Using form As New ValdaVik.FormMain, boxes As New MessageBoxCloser
+        Using form As New ValdaVik.FormMain, boxes As New ModalDriver
             Dim ret As Boolean = CBool(CallPrivate(form, "LoginDisp"))
             Assert.False(ret)
-            Assert.Equal(1, boxes.Count)
+            Assert.Equal(1, boxes.Boxes)
         End Using
         Assert.Equal(0L, Count("MST_SYSTEM"))
     End Sub
 
     <Fact>
     Public Sub TableMaintenance_RunsUpToItsHiddenText()
-        Using form As New ValdaVik.FormMain, boxes As New MessageBoxCloser
+        Using form As New ValdaVik.FormMain, boxes As New ModalDriver
             CallPrivate(form, "TableMaintenance")
             ' The reserve label step's SQL is hidden (W.ap), so the step fails there, and
             ' TableMaintenance shows its single message and stops.
-            Assert.Equal(1, boxes.Count)
+            Assert.Equal(1, boxes.Boxes)
         End Using
         Assert.Equal(0L, Count("MST_RESERVE_LABEL"))
     End Sub

@@ -1,4 +1,4 @@
-''' <summary>What the job tests share: private calls, a screen's controls and buttons, test rows in and values read back, closing the message boxes.</summary>
+''' <summary>What the job tests share: private calls, a screen's controls and buttons, test rows in and values read back.</summary>
 Public Module TestSupport
     Private Const DatabaseName As String = "Clinic"
 
@@ -54,34 +54,4 @@ Public Module TestSupport
     Public Sub Press(target As Object, name As String)
         Member(Of Button)(target, name).PerformClick()
     End Sub
-
-    ''' <summary>Closes each message box the code under test opens and counts them.</summary>
-    Public NotInheritable Class MessageBoxCloser
-        Implements IDisposable
-
-        Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 100}
-        Private ReadOnly closed As New List(Of Form)
-
-        Public Sub New()
-            AddHandler timer.Tick, AddressOf OnTick
-            timer.Start()
-        End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return closed.Count
-            End Get
-        End Property
-
-        Private Sub OnTick(sender As Object, e As EventArgs)
-            For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not closed.Contains(f)).ToList()
-                closed.Add(box)
-                box.Close()
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
 End Module
