@@ -33,8 +33,8 @@ Public Class LabAndPrintTests
         Dim pages As List(Of Drawing.Image) = Nothing
         Dim controlsBefore, controlsAfter As Integer
         ' The preview button previews the report through EvviZo's FormPrintPreview.
-        Using driver As New L16.ModalDriver(20)
-            driver.On("FormPrintPreview", Sub(f)
+        Using driver As New ScreenDriver(20)
+            driver.On(Of EvviZo.FormPrintPreview)(Sub(f)
                                               Dim ctl = f.GetType().GetProperty("C1PrintPreviewControl1", Flags).GetValue(f)
                                               Dim pane = ctl.GetType().GetProperty("PreviewPane").GetValue(ctl)
                                               pages = DirectCast(Member(Of Object)(pane, "_pages"), List(Of Drawing.Image))
@@ -76,9 +76,9 @@ Public Class LabAndPrintTests
         Sql("DELETE FROM MST_BLOOD_EXAM_GENERAL")
         Sql("INSERT INTO MST_BLOOD_EXAM_GENERAL (YEARS_PUPPY_KITTY, YEARS_GERIATRIC) VALUES (@p0, @p1)", 1, 7)
         Dim shown As String = Nothing
-        Using typical As New ValdaVik.FormBloodExamTypical, driver As New L16.ModalDriver(20)
-            driver.Answer(DialogResult.OK)
-            driver.On("DialogKensaAgeType", Sub(f)
+        Using typical As New ValdaVik.FormBloodExamTypical, driver As New ScreenDriver(20)
+            driver.Answers.Enqueue(DialogResult.OK)
+            driver.On(Of ValdaVik.DialogKensaAgeType)(Sub(f)
                                                 shown = Member(Of TextBox)(f, "tbx_puppykitty").Text & "/" & Member(Of TextBox)(f, "tbx_geriatric").Text
                                                 Member(Of TextBox)(f, "tbx_puppykitty").Text = "2"
                                                 Member(Of TextBox)(f, "tbx_geriatric").Text = "9"
@@ -102,9 +102,9 @@ Public Class LabAndPrintTests
             Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, @p2, @p3)", i, "user" & i, "", If(i = 1, 1, 0))
         Next
         Dim shown As String = Nothing
-        Using typical As New ValdaVik.FormBloodExamTypical, driver As New L16.ModalDriver(20)
-            driver.Answer(DialogResult.Yes)
-            driver.On("DialogKensaUser", Sub(f)
+        Using typical As New ValdaVik.FormBloodExamTypical, driver As New ScreenDriver(20)
+            driver.Answers.Enqueue(DialogResult.Yes)
+            driver.On(Of ValdaVik.DialogKensaUser)(Sub(f)
                                              shown = Member(Of TextBox)(f, "tbx_name1").Text & "/" & Member(Of TextBox)(f, "tbx_name2").Enabled.ToString()
                                              Member(Of TextBox)(f, "tbx_name1").Text = "Dr. Berg"
                                              Member(Of CheckBox)(f, "cbx_is_use3").Checked = True
@@ -209,7 +209,7 @@ Public Class LabAndPrintTests
 
     <Fact>
     Public Sub DmPostCard_WarnsAndClosesWithoutItsLayoutFile()
-        Using card As New ValdaVik.FormDmPostCard, driver As New L16.ModalDriver(20)
+        Using card As New ValdaVik.FormDmPostCard, driver As New ScreenDriver(20)
             ' The layout file's name is hidden text, so Load finds no file, warns and closes.
             L16.CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
             Assert.Equal(1, driver.Messages.Count)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Drives the screens of the clinic, staff, customer and pet masters the way a user does: a step per
+''' Drives the screens the job tests open the way a user does: a step per
 ''' screen type runs once that screen is shown (the screens are modal, so the steps run from a timer
 ''' inside their message loops); message boxes are answered in order from Answers (then closed) and
 ''' their texts kept; errors and a time limit close what is left open.
@@ -12,13 +12,21 @@ Public NotInheritable Class ScreenDriver
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Errors As New List(Of Exception)
     Public ReadOnly Seen As New List(Of Form)
+    ''' <summary>The screens a step ran on (type names), in order.</summary>
+    Public ReadOnly Driven As New List(Of String)
 
     Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 100}
     Private deadline As Date
 
     Public Sub New()
         AddHandler timer.Tick, AddressOf OnTick
-        AddHandler Application.ThreadException, AddressOf OnThreadException
+    End Sub
+
+    ''' <summary>Drives at once, for code a test calls itself (not through Run), up to the time limit.</summary>
+    Public Sub New(seconds As Integer)
+        Me.New()
+        deadline = Date.Now.AddSeconds(seconds)
+        timer.Start()
     End Sub
 
     Public Function [On](Of T As Form)(stepOn As Action(Of T)) As ScreenDriver
@@ -30,11 +38,13 @@ Public NotInheritable Class ScreenDriver
     Public Sub Run(opener As Action, Optional seconds As Integer = 30)
         deadline = Date.Now.AddSeconds(seconds)
         timer.Start()
+        AddHandler Application.ThreadException, AddressOf OnThreadException
         Try
             opener()
         Catch ex As Exception
             Errors.Add(ex)
         Finally
+            RemoveHandler Application.ThreadException, AddressOf OnThreadException
             timer.Stop()
         End Try
     End Sub
@@ -59,6 +69,7 @@ Public NotInheritable Class ScreenDriver
             Dim stepOn As Action(Of Form) = Nothing
             If Steps.TryGetValue(f.GetType(), stepOn) Then
                 Seen.Add(f)
+                Driven.Add(f.GetType().Name)
                 ' Posted, not run here: a step that opens a modal screen must not hold the tick.
                 Dim screen As Form = f
                 f.BeginInvoke(New MethodInvoker(Sub()
@@ -92,7 +103,6 @@ Public NotInheritable Class ScreenDriver
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
-        RemoveHandler Application.ThreadException, AddressOf OnThreadException
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
         Next
