@@ -2,6 +2,7 @@ using System;
 using System.Reflection;
 using System.Windows.Forms;
 using EvviZo;
+using EvviZo.Tests.Jobs;
 using Xunit;
 
 namespace EvviZo.Tests
@@ -12,46 +13,26 @@ namespace EvviZo.Tests
 	public class StartTests
 	{
 		private static readonly Assembly App = typeof(MDIParentStart).Assembly;
-		private const BindingFlags Any = BindingFlags.Public | BindingFlags.NonPublic | BindingFlags.Instance | BindingFlags.Static | BindingFlags.FlattenHierarchy;
-
-		private static object Get(Type type, object target, string name)
-		{
-			PropertyInfo p = type.GetProperty(name, Any);
-			return p != null ? p.GetValue(target) : type.GetField(name, Any).GetValue(target);
-		}
-
-		private static object Call(object target, string name)
-		{
-			return target.GetType().GetMethod(name, Any, null, Type.EmptyTypes, null).Invoke(target, null);
-		}
-
-		// The default instance My.MyProject.Forms.MDIParentStart, as the screens reach it.
-		private static MDIParentStart DefaultInstance()
-		{
-			Type myProject = App.GetType("EvviZo.My.MyProject");
-			object forms = Get(myProject, null, "Forms");
-			return (MDIParentStart)Get(forms.GetType(), forms, "MDIParentStart");
-		}
 
 		[Fact]
 		public void ApplicationClassBuildsMainWindow()
 		{
 			Type appType = App.GetType("EvviZo.My.MyApplication");
 			object app = Activator.CreateInstance(appType, true);
-			appType.GetMethod("OnCreateMainForm", Any).Invoke(app, null);
-			Form main = (Form)Get(appType, app, "MainForm");
+			Reflect.Call(app, "OnCreateMainForm");
+			Form main = (Form)Reflect.Get(app, "MainForm");
 
 			Assert.IsType<MDIParentStart>(main);
 			Assert.True(main.IsMdiContainer);
-			Assert.Same(main, DefaultInstance());
+			Assert.Same(main, Reflect.Main());
 		}
 
 		[Fact]
 		public void ChangeChildFormShowsHome()
 		{
-			MDIParentStart main = DefaultInstance();
+			MDIParentStart main = Reflect.Main();
 			main.mode = MDIParentStart.MODE_HOME;
-			Call(main, "ChangeChildForm");
+			Reflect.Call(main, "ChangeChildForm");
 
 			Assert.NotNull(main.childFormHome);
 			Assert.Same(main, main.childFormHome.MdiParent);
