@@ -571,7 +571,7 @@ namespace C1.Win.C1FlexGrid
 		}
 
 		// ---- selection ----
-		public int Row { get { return _row; } set { if (value < 0) _cursorCleared = false; Select(value, _col < 0 ? Cols.Fixed : _col); } }
+		public int Row { get { return _row; } set { Select(value, _col < 0 ? Cols.Fixed : _col); } }
 		public int Col { get { return _col; } set { Select(_row < 0 ? Rows.Fixed : _row, value); } }
 		public int RowSel { get { return _rowSel; } set { SelectRange(_row, _col, value, _colSel); } }
 		public int ColSel { get { return _colSel; } set { SelectRange(_row, _col, _rowSel, value); } }
@@ -583,6 +583,8 @@ namespace C1.Win.C1FlexGrid
 		private void SelectRange(int r1, int c1, int r2, int c2)
 		{
 			if (_inSelect) return;
+			// a selection of no row means no cursor: rows added later do not bring one back
+			if (r1 < 0) _cursorCleared = false;
 			if (r1 >= Rows.Count) r1 = Rows.Count - 1; if (r2 >= Rows.Count) r2 = Rows.Count - 1;
 			if (c1 >= Cols.Count) c1 = Cols.Count - 1; if (c2 >= Cols.Count) c2 = Cols.Count - 1;
 			if (r1 == _row && c1 == _col && r2 == _rowSel && c2 == _colSel) return;
