@@ -43,12 +43,49 @@ CREATE TABLE MST_BLOOD_EXAM_ITEM_MASTER (
     kana_name nvarchar(100) COLLATE NOCASE
 );
 
--- パスワードマスタ (W.W.GetConvPw, FormGeneralPw)
+-- パスワードマスタ (W.W.GetConvPw, FormGeneralPw; admin / lock_menu_pw are the administrator's and the staff's
+-- passwords, the six lock codes 0 none, 1 administrator and staff, 2 administrator: DialogGeneralPwLockMenu)
 CREATE TABLE MST_PW (
     code nvarchar(50) COLLATE NOCASE,
     comment nvarchar(200) COLLATE NOCASE,
     admin nvarchar(200) COLLATE NOCASE,
-    lock_menu_pw nvarchar(200) COLLATE NOCASE
+    lock_menu_pw nvarchar(200) COLLATE NOCASE,
+    update_date datetime,
+    csvtoriconv int NOT NULL DEFAULT 0,
+    nyukinprint int NOT NULL DEFAULT 0,
+    salesprint int NOT NULL DEFAULT 0,
+    analyzing int NOT NULL DEFAULT 0,
+    shireprint int NOT NULL DEFAULT 0,
+    syukkinprint int NOT NULL DEFAULT 0
+);
+
+-- 獣医師・職員マスタ (FormVetStaff, DialogStaffAddEdit)
+CREATE TABLE MST_VET (
+    vet_id INTEGER PRIMARY KEY,
+    vet_name_eng nvarchar(10) COLLATE NOCASE,
+    vet_name_kana nvarchar(50) COLLATE NOCASE,
+    vet_owner_name nvarchar(50) COLLATE NOCASE,
+    seq int
+);
+
+CREATE TABLE MST_STAFF (
+    staff_id INTEGER PRIMARY KEY,
+    staff_name_kana nvarchar(50) COLLATE NOCASE,
+    staff_tel_no nvarchar(50) COLLATE NOCASE,
+    sort int
+);
+
+-- ユーザーフラグ (FormUserFlag)
+CREATE TABLE MST_USER_FLAG (
+    is_use1 bit,
+    is_use2 bit,
+    name1 nvarchar(20) COLLATE NOCASE,
+    name2 nvarchar(20) COLLATE NOCASE
+);
+
+-- ユーザー所属グループ (FormEkartePrescription)
+CREATE TABLE MST_USER_GROUP (
+    group_id nvarchar(50) COLLATE NOCASE
 );
 
 -- 番号表示マスタ (FormRewriteCard)
@@ -109,13 +146,16 @@ CREATE TABLE MST_DEAD_LOST (
     adopt nvarchar(20) COLLATE NOCASE
 );
 
--- 汎用マスタ (DialogEtcEra, DialogReserveDates)
+-- 汎用マスタ (DialogEtcEra, DialogReserveDates; FormCustNumbering reads the first row's CUST_NO_AUTO and writes
+-- the row whose HASHI is 1)
 CREATE TABLE MST_GENERAL (
     INTEGER_NO nvarchar(50) COLLATE NOCASE,
     SYS_INT int,
     NAME nvarchar(100) COLLATE NOCASE,
     FLAG int,
-    NUM_1 nvarchar(50) COLLATE NOCASE
+    NUM_1 nvarchar(50) COLLATE NOCASE,
+    HASHI int,
+    CUST_NO_AUTO bit
 );
 
 -- 検査年齢区分 (DialogKensaAgeType)
@@ -174,6 +214,25 @@ CREATE TABLE MST_PET_HAIR_COLOR (
     pet_kind_id int,
     hair_color_name nvarchar(50) COLLATE NOCASE,
     disp_order int
+);
+
+-- 食種・飼料・好物マスタ (FormPetCommon)
+CREATE TABLE MST_PET_DIETARY (
+    cmn_data_id INTEGER PRIMARY KEY,
+    cmn_dietary nvarchar(50) COLLATE NOCASE,
+    cmn_disp_order int
+);
+
+CREATE TABLE MST_PET_FEEDLOT (
+    cmn_data_id INTEGER PRIMARY KEY,
+    cmn_feedlot nvarchar(50) COLLATE NOCASE,
+    cmn_disp_order int
+);
+
+CREATE TABLE MST_PET_LIKEFOOD (
+    cmn_data_id INTEGER PRIMARY KEY,
+    cmn_likefood nvarchar(50) COLLATE NOCASE,
+    cmn_disp_order int
 );
 
 -- 保険会社・保険プラン (DialogIns, DialogInsEdit, DialogInsPlan)

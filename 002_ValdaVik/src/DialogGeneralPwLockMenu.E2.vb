@@ -1,83 +1,83 @@
-' DialogGeneralPwLockMenu: names its pieces use and none declares. Strings are the hidden table W.ap, the table name W.ad.MST_PW.
+' DialogGeneralPwLockMenu: names its pieces use and none declares. the MST_PW columns, lock codes and SQL pieces, the table name W.ad.MST_PW.
 Partial Class DialogGeneralPwLockMenu
     Friend Shared ReadOnly Property str_AdminPw() As String
         Get
-            Return Global.W.ap.PW_MST_NEW_PASS()
+            Return "admin"
         End Get
     End Property
     Friend Shared ReadOnly Property str_StaffPw() As String
         Get
-            Return Global.W.ap.PW_MST_NEW_USER()
+            Return "lock_menu_pw"
         End Get
     End Property
     Friend Shared ReadOnly Property str_ConfNokori() As String
         Get
-            Return Global.W.ap.str_ConfNokori()
+            Return "登録の確認"
         End Get
     End Property
     Friend Shared ReadOnly Property str_Admin() As String
         Get
-            Return Global.W.ap.str_Admin()
+            Return "2"
         End Get
     End Property
     Friend Shared ReadOnly Property str_AdminAndStaff() As String
         Get
-            Return Global.W.ap.str_AdminAndStaff()
+            Return "1"
         End Get
     End Property
     Friend Shared ReadOnly Property str_None() As String
         Get
-            Return Global.W.ap.str_None()
+            Return "0"
         End Get
     End Property
     Friend Shared ReadOnly Property col_UpDate() As String
         Get
-            Return Global.W.ap.col_UpDate()
+            Return "update_date"
         End Get
     End Property
     Friend Shared ReadOnly Property col_csvtoriconv() As String
         Get
-            Return Global.W.ap.col_csvtoriconv()
+            Return "csvtoriconv"
         End Get
     End Property
     Friend Shared ReadOnly Property col_nyukinprint() As String
         Get
-            Return Global.W.ap.col_nyukinprint()
+            Return "nyukinprint"
         End Get
     End Property
     Friend Shared ReadOnly Property col_salesprint() As String
         Get
-            Return Global.W.ap.col_salesprint()
+            Return "salesprint"
         End Get
     End Property
     Friend Shared ReadOnly Property col_analyzing() As String
         Get
-            Return Global.W.ap.col_analyzing()
+            Return "analyzing"
         End Get
     End Property
     Friend Shared ReadOnly Property col_shireprint() As String
         Get
-            Return Global.W.ap.col_shireprint()
+            Return "shireprint"
         End Get
     End Property
     Friend Shared ReadOnly Property col_syukkinprint() As String
         Get
-            Return Global.W.ap.col_syukkinprint()
+            Return "syukkinprint"
         End Get
     End Property
     Friend Shared ReadOnly Property strUpdateCommon_NewFormat() As String
         Get
-            Return Global.W.ap.strUpdateCommon_NewFormat()
+            Return "UPDATE {0} SET {1} = GETDATE()"
         End Get
     End Property
     Friend Shared ReadOnly Property strUpdateCommon_SimpleFormat() As String
         Get
-            Return Global.W.ap.strUpdateCommon_SimpleFormat()
+            Return ", {0} = '{1}'"
         End Get
     End Property
     Friend Shared ReadOnly Property strUpdateCommon_WhereMST() As String
         Get
-            Return Global.W.ap.strUpdateCommon_WhereMST()
+            Return " WHERE 1 = 1"
         End Get
     End Property
     Friend Shared ReadOnly Property tbl_MST_PW() As String

@@ -1,43 +1,43 @@
-' DialogGeneralPwSetting: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W, the key W.ad.CryptKey.
+' DialogGeneralPwSetting: names its pieces use and none declares. the messages, captions and MST_PW columns, connections W.ad.W, the key W.ad.CryptKey.
 Partial Class DialogGeneralPwSetting
     Friend Shared ReadOnly Property msg_ins() As String
         Get
-            Return Global.W.ap.msg_ins()
+            Return "パスワードを登録します。よろしいですか？"
         End Get
     End Property
     Friend Shared ReadOnly Property info_notic() As String
         Get
-            Return Global.W.ap.info_notic()
+            Return "確認"
         End Get
     End Property
     Friend Shared ReadOnly Property insert_admin() As String
         Get
-            Return Global.W.ap.insert_admin()
+            Return "先に管理者パスワードを設定してください。"
         End Get
     End Property
     Friend Shared ReadOnly Property info_warn() As String
         Get
-            Return Global.W.ap.info_warn()
+            Return "注意"
         End Get
     End Property
     Friend Shared ReadOnly Property btn_disp_noset() As String
         Get
-            Return Global.W.ap.btn_disp_noset()
+            Return "未設定"
         End Get
     End Property
     Friend Shared ReadOnly Property btn_disp_set() As String
         Get
-            Return Global.W.ap.btn_disp_set()
+            Return "設定済み"
         End Get
     End Property
     Friend Shared ReadOnly Property btn_regi_new() As String
         Get
-            Return Global.W.ap.btn_regi_new()
+            Return "新規設定"
         End Get
     End Property
     Friend Shared ReadOnly Property btn_regi_edit() As String
         Get
-            Return Global.W.ap.btn_regi_edit()
+            Return "変更"
         End Get
     End Property
     Friend Shared ReadOnly Property key() As String
@@ -49,12 +49,12 @@ Partial Class DialogGeneralPwSetting
         Friend NotInheritable Class PW_MST
             Friend Shared ReadOnly Property NEW_PASS() As String
                 Get
-                    Return Global.W.ap.PW_MST_NEW_PASS()
+                    Return "admin"
                 End Get
             End Property
             Friend Shared ReadOnly Property NEW_USER() As String
                 Get
-                    Return Global.W.ap.PW_MST_NEW_USER()
+                    Return "lock_menu_pw"
                 End Get
             End Property
         End Class

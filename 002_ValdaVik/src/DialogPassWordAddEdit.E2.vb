@@ -35,16 +35,16 @@ Partial Public Class DialogPassWordAddEdit
         tbx_pw.Focus()
     End Sub
 
-    ' MST_PW の列名 (DialogGeneralPwSetting の DB.PW_MST と同じ、隠し文字列表 W.ap)
+    ' MST_PW の列名 (DialogGeneralPwSetting の DB.PW_MST と同じ)
     Private NotInheritable Class NameList
         Friend Shared ReadOnly Property DB_COLUMN_nmADMIN_PW() As String
             Get
-                Return Global.W.ap.PW_MST_NEW_PASS()
+                Return "admin"
             End Get
         End Property
         Friend Shared ReadOnly Property DB_COLUMN_nmGENERAL_PW() As String
             Get
-                Return Global.W.ap.PW_MST_NEW_USER()
+                Return "lock_menu_pw"
             End Get
         End Property
     End Class

@@ -1,25 +1,25 @@
-' DialogStaffAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogStaffAddEdit: names its pieces use and none declares: the MST_STAFF columns it writes (as FormVetStaff's ripSRC names them).
 Partial Class DialogStaffAddEdit
 
     Private NotInheritable Class 職員マスタ
         Friend Shared ReadOnly Property 略称() As String
             Get
-                Return Global.W.ap.略称()
+                Return "staff_name_kana"
             End Get
         End Property
         Friend Shared ReadOnly Property 職員名() As String
             Get
-                Return Global.W.ap.職員名()
+                Return "staff_tel_no"
             End Get
         End Property
         Friend Shared ReadOnly Property 職員CD() As String
             Get
-                Return Global.W.ap.職員CD()
+                Return "staff_id"
             End Get
         End Property
         Friend Shared ReadOnly Property 表示順() As String
             Get
-                Return Global.W.ap.表示順()
+                Return "sort"
             End Get
         End Property
     End Class

@@ -1,4 +1,4 @@
-' FormCustNumbering: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormCustNumbering: names its pieces use and none declares. the MST_GENERAL columns of the customer numbering setting, connections W.ad.W.
 Partial Class FormCustNumbering
 
 
@@ -19,17 +19,17 @@ Partial Class FormCustNumbering
         End Property
         Friend Shared ReadOnly Property MST_GENERAL_FIELD_CUST_NO_AUTO() As String
             Get
-                Return Global.W.ap.MST_GENERAL_FIELD_CUST_NO_AUTO()
+                Return "CUST_NO_AUTO"
             End Get
         End Property
         Friend Shared ReadOnly Property MST_GENERAL_FIELD_HASHI() As String
             Get
-                Return Global.W.ap.MST_GENERAL_FIELD_HASHI()
+                Return "HASHI"
             End Get
         End Property
         Friend Shared ReadOnly Property HASHI_NUM() As String
             Get
-                Return Global.W.ap.HASHI_NUM()
+                Return "1"
             End Get
         End Property
     End Class

@@ -1,8 +1,8 @@
-' FormGeneralPw: names its pieces use and none declares. Strings are the hidden table W.ap, the connection W.ad.W, the key W.ad.CryptKey.
+' FormGeneralPw: names its pieces use and none declares. the MST_PW query and the messages, the connection W.ad.W, the key W.ad.CryptKey.
 Partial Class FormGeneralPw
     Friend Shared ReadOnly Property SQL_SELECT() As String
         Get
-            Return Global.W.ap.SQL_SELECT()
+            Return "SELECT *"
         End Get
     End Property
     Friend Shared ReadOnly Property DB_CONN() As String
@@ -18,22 +18,22 @@ Partial Class FormGeneralPw
     Private NotInheritable Class Resource
         Friend Shared ReadOnly Property GeneralPwMsg() As String
             Get
-                Return Global.W.ap.GeneralPwMsg()
+                Return "パスワードを設定しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property GeneralLockMenuNoPwMsg() As String
             Get
-                Return Global.W.ap.GeneralLockMenuNoPwMsg()
+                Return "管理者パスワードが設定されていません。先にパスワード設定で管理者パスワードを設定してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property GeneralLockMenuNoPwCaption() As String
             Get
-                Return Global.W.ap.GeneralLockMenuNoPwCaption()
+                Return "ロックメニュー設定"
             End Get
         End Property
         Friend Shared ReadOnly Property GeneralLockMenu() As String
             Get
-                Return Global.W.ap.GeneralLockMenu()
+                Return "ロックメニューを設定しました。"
             End Get
         End Property
     End Class

@@ -27,7 +27,7 @@ Public Class FormGeneralPw
         ' Clear before Fill so a re-read replaces rows instead of appending them, keeping Rows(0)
         ' current.
         dtPwInfo.Clear()
-        Using da As New SqlClient.SqlDataAdapter(SQL_SELECT + ", FROM " + MST_PW, DB_CONN)
+        Using da As New SqlClient.SqlDataAdapter(SQL_SELECT + " FROM " + MST_PW, DB_CONN)
             da.Fill(dtPwInfo)
         End Using
 

@@ -1,40 +1,40 @@
-' FormUserFlag: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormUserFlag: names its pieces use and none declares. the SQL pieces and column names of MST_USER_FLAG and the messages, connections W.ad.W.
 Partial Class FormUserFlag
 
     Private NotInheritable Class ResFormUserFlagCommon
         Friend Shared ReadOnly Property UpdateStrPre() As String
             Get
-                Return Global.W.ap.UpdateStrPre()
+                Return "UPDATE "
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateStrMid() As String
             Get
-                Return Global.W.ap.UpdateStrMid()
+                Return " SET "
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateStrIsUse1() As String
             Get
-                Return Global.W.ap.UpdateStrIsUse1()
+                Return "is_use1 = "
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateStrIsUse2() As String
             Get
-                Return Global.W.ap.UpdateStrIsUse2()
+                Return ", is_use2 = "
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateStrName1() As String
             Get
-                Return Global.W.ap.UpdateStrName1()
+                Return ", name1 = N'"
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateStrValueEnd() As String
             Get
-                Return Global.W.ap.UpdateStrValueEnd()
+                Return "'"
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateStrName2() As String
             Get
-                Return Global.W.ap.UpdateStrName2()
+                Return ", name2 = N'"
             End Get
         End Property
     End Class
@@ -42,27 +42,27 @@ Partial Class FormUserFlag
     Private NotInheritable Class Word
         Friend Shared ReadOnly Property col_is_use1() As String
             Get
-                Return Global.W.ap.col_is_use1()
+                Return "is_use1"
             End Get
         End Property
         Friend Shared ReadOnly Property col_is_use2() As String
             Get
-                Return Global.W.ap.col_is_use2()
+                Return "is_use2"
             End Get
         End Property
         Friend Shared ReadOnly Property col_name1() As String
             Get
-                Return Global.W.ap.col_name1()
+                Return "name1"
             End Get
         End Property
         Friend Shared ReadOnly Property col_name2() As String
             Get
-                Return Global.W.ap.col_name2()
+                Return "name2"
             End Get
         End Property
         Friend Shared ReadOnly Property str_confirm() As String
             Get
-                Return Global.W.ap.str_confirm()
+                Return "確認"
             End Get
         End Property
     End Class
@@ -70,7 +70,7 @@ Partial Class FormUserFlag
     Private NotInheritable Class ResFormUserFlag
         Friend Shared ReadOnly Property Msg1() As String
             Get
-                Return Global.W.ap.Msg1()
+                Return "ユーザーフラグを登録します。よろしいですか？"
             End Get
         End Property
     End Class
@@ -78,7 +78,7 @@ Partial Class FormUserFlag
     Private NotInheritable Class ResFormCommon
         Friend Shared ReadOnly Property SelectStrPre() As String
             Get
-                Return Global.W.ap.SelectStrPre()
+                Return "SELECT * FROM "
             End Get
         End Property
     End Class

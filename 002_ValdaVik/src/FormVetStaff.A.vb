@@ -1,65 +1,65 @@
-' FormVetStaff: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormVetStaff: names its pieces use and none declares: the column names of MST_VET/MST_STAFF (ripSRC) and the SQL pieces (ripSQL).
 Partial Class FormVetStaff
 
     Private NotInheritable Class ripSRC
         Friend Shared ReadOnly Property vet_sort() As String
             Get
-                Return Global.W.ap.vet_sort()
+                Return "seq"
             End Get
         End Property
         Friend Shared ReadOnly Property vet_id() As String
             Get
-                Return Global.W.ap.vet_id()
+                Return "vet_id"
             End Get
         End Property
         Friend Shared ReadOnly Property vet_name_eng() As String
             Get
-                Return Global.W.ap.vet_name_eng()
+                Return "vet_name_eng"
             End Get
         End Property
         Friend Shared ReadOnly Property vet_name_kana() As String
             Get
-                Return Global.W.ap.vet_name_kana()
+                Return "vet_name_kana"
             End Get
         End Property
         Friend Shared ReadOnly Property vet_owner_name() As String
             Get
-                Return Global.W.ap.vet_owner_name()
+                Return "vet_owner_name"
             End Get
         End Property
         Friend Shared ReadOnly Property sort() As String
             Get
-                Return Global.W.ap.sort()
+                Return "sort"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_id() As String
             Get
-                Return Global.W.ap.staff_id()
+                Return "staff_id"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_name_kana() As String
             Get
-                Return Global.W.ap.staff_name_kana()
+                Return "staff_name_kana"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_tel_no() As String
             Get
-                Return Global.W.ap.staff_tel_no()
+                Return "staff_tel_no"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_sort() As String
             Get
-                Return Global.W.ap.staff_sort()
+                Return "sort"
             End Get
         End Property
         Friend Shared ReadOnly Property vet_insert_filter() As String
             Get
-                Return Global.W.ap.vet_insert_filter()
+                Return "vet_id = -1"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_insert_filter() As String
             Get
-                Return Global.W.ap.staff_insert_filter()
+                Return "staff_id = -1"
             End Get
         End Property
     End Class
@@ -67,32 +67,32 @@ Partial Class FormVetStaff
     Private NotInheritable Class ripSQL
         Friend Shared ReadOnly Property ffConf_show_vet_by_attending_on_select_vet() As String
             Get
-                Return Global.W.ap.ffConf_show_vet_by_attending_on_select_vet()
+                Return "SELECT spec_accnt_new1 FROM "
             End Get
         End Property
         Friend Shared ReadOnly Property fMstGet_adapter() As String
             Get
-                Return Global.W.ap.fMstGet_adapter()
+                Return "SELECT * FROM "
             End Get
         End Property
         Friend Shared ReadOnly Property fCon_adapter_order_by_sort() As String
             Get
-                Return Global.W.ap.fCon_adapter_order_by_sort()
+                Return " ORDER BY "
             End Get
         End Property
         Friend Shared ReadOnly Property seq() As String
             Get
-                Return Global.W.ap.seq()
+                Return "seq"
             End Get
         End Property
         Friend Shared ReadOnly Property fCon_adapter_order_by_desc() As String
             Get
-                Return Global.W.ap.fCon_adapter_order_by_desc()
+                Return " DESC"
             End Get
         End Property
         Friend Shared ReadOnly Property sort() As String
             Get
-                Return Global.W.ap.sort()
+                Return "sort"
             End Get
         End Property
     End Class

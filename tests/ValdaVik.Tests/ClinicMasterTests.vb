@@ -25,37 +25,84 @@ Public Class ClinicMasterTests
     End Sub
 
     <Fact>
-    Public Sub VetStaff_StopsAtItsHiddenVetQuery()
-        Dim shown As Boolean
-        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormVetStaff)("btn_Master2_Click", "btn_cancel", shown)
-        ' Load's first query (the vet list) is hidden text; the screen still comes up, empty.
-        Assert.True(shown)
-        Dim ex = ScreenDriver.Cause(errors.Single())
-        Assert.IsType(Of SqlClient.SqlException)(ex)
-        Assert.Contains("FormVetStaff.VetRefresh", ex.StackTrace)
+    Public Sub VetStaff_SavesTheStaffAddedAndEditedAndTheVetDeleted_VetAddStopsAtItsHiddenEncoding()
+        Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
+        Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, spec_accnt_new1) VALUES (1, 1)")
+        Sql("DELETE FROM MST_VET")
+        Sql("INSERT INTO MST_VET (vet_name_eng, vet_name_kana, vet_owner_name, seq) VALUES ('1', N'院長', N'山田太郎', 1), ('2', N'獣医師', N'佐藤花子', 2)")
+        Sql("DELETE FROM MST_STAFF")
+        Sql("INSERT INTO MST_STAFF (staff_name_kana, staff_tel_no, sort) VALUES (N'たなか', N'田中一郎', 1), (N'すずき', N'鈴木二郎', 2)")
+        Dim attending As String = Nothing
+        Dim vetAdd As Exception = Nothing
+        Dim result As DialogResult = DialogResult.None
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogStaffAddEdit)(Sub(f)
+                                                      Dim name = Member(Of TextBox)(f, "tbx_staffname")
+                                                      If name.Text = "" Then
+                                                          Member(Of TextBox)(f, "tbx_nickname").Text = "さと"
+                                                          name.Text = "佐藤三郎"
+                                                      Else
+                                                          name.Text = "田中一朗"
+                                                      End If
+                                                      d.Answers.Enqueue(DialogResult.OK)
+                                                      Press(f, "btn_ok")
+                                                  End Sub)
+            d.On(Of ValdaVik.FormVetStaff)(Sub(f)
+                                                attending = Member(Of Label)(f, "lbl_vet_by_attending").Text
+                                                Try
+                                                    Press(f, "btn_add_vet")
+                                                Catch ex As TypeInitializationException
+                                                    vetAdd = ex
+                                                End Try
+                                                Press(f, "btn_add_staff")
+                                                Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_staff").Row = 1
+                                                Press(f, "btn_edit_staff")
+                                                Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_vet").Row = 2
+                                                ' Cancelled first, then confirmed.
+                                                d.Answers.Enqueue(DialogResult.Cancel)
+                                                Press(f, "btn_delete_vet")
+                                                d.Answers.Enqueue(DialogResult.OK)
+                                                Press(f, "btn_delete_vet")
+                                                d.Answers.Enqueue(DialogResult.Yes)
+                                                Press(f, "btn_ok")
+                                                result = f.DialogResult
+                                            End Sub)
+            d.RunHandler(main, "btn_Master2_Click")
+            Assert.Empty(d.Errors)
+        End Using
+        Assert.Equal("○", attending)
+        ' The vet dialog's text encoding is named by hidden text (DialogVetAddEdit's shared field).
+        Assert.Contains("DialogVetAddEdit", vetAdd.Message)
+        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal({"1"}, RowTexts("SELECT vet_name_eng FROM MST_VET"))
+        Assert.Equal({"たなか|田中一朗|1", "すずき|鈴木二郎|2", "さと|佐藤三郎|3"},
+                     RowTexts("SELECT staff_name_kana, staff_tel_no, sort FROM MST_STAFF ORDER BY sort"))
     End Sub
 
     <Fact>
-    Public Sub CustNumbering_ReadsTheGeneralRowAndKeepsItWhenTheUpdateFails()
+    Public Sub CustNumbering_ShowsTheStoredSettingAndSavesAutoNumbering()
         Sql("DELETE FROM MST_GENERAL")
-        Sql("INSERT INTO MST_GENERAL (INTEGER_NO, SYS_INT) VALUES ('CUST', 0)")
+        Sql("INSERT INTO MST_GENERAL (HASHI, CUST_NO_AUTO) VALUES (1, 0)")
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
-            Dim result As DialogResult = DialogResult.None
+            Dim manual As Boolean
+            Dim results As New List(Of DialogResult)
             d.On(Of ValdaVik.FormCustNumbering)(Sub(f)
+                                                     manual = Member(Of RadioButton)(f, "rbtn_cust_no_manual").Checked
                                                      Member(Of RadioButton)(f, "rbtn_cust_no_auto").Checked = True
+                                                     ' No keeps the screen open; Yes saves and closes it.
+                                                     d.Answers.Enqueue(DialogResult.No)
+                                                     Press(f, "btn_ok")
+                                                     results.Add(f.DialogResult)
                                                      d.Answers.Enqueue(DialogResult.Yes)
                                                      Press(f, "btn_ok")
-                                                     result = f.DialogResult
-                                                     Press(f, "btn_cancel")
+                                                     results.Add(f.DialogResult)
                                                  End Sub)
             d.RunHandler(main, "btn_Master3_Click")
-            ' The general row is read, but its column name is hidden text; so is the update's SQL,
-            ' which rolls back, shows its error and keeps the screen open.
-            Assert.IsType(Of ArgumentNullException)(ScreenDriver.Cause(d.Errors.Single()))
-            Assert.Equal(2, d.Messages.Count)
-            Assert.Equal(DialogResult.None, result)
+            Assert.Empty(d.Errors)
+            Assert.True(manual)
+            Assert.Equal({DialogResult.None, DialogResult.OK}, results.ToArray())
         End Using
-        Assert.Equal(0L, Value("SELECT SYS_INT FROM MST_GENERAL WHERE INTEGER_NO = 'CUST'"))
+        Assert.Equal(True, Value("SELECT CUST_NO_AUTO FROM MST_GENERAL WHERE HASHI = 1"))
     End Sub
 
     <Fact>

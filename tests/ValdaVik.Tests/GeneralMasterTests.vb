@@ -213,12 +213,29 @@ Public Class GeneralMasterTests
     End Sub
 
     <Fact>
-    Public Sub UserFlag_StopsAtItsHiddenQuery()
-        Dim shown As Boolean
-        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormUserFlag)("btn_Etc5_Click", "btn_cancel", shown)
-        Assert.True(shown)
-        Dim ex = ScreenDriver.Cause(errors.Single())
-        Assert.IsType(Of SqlClient.SqlException)(ex)
-        Assert.Contains("FormUserFlag.FormUserFlag_Load", ex.StackTrace)
+    Public Sub UserFlag_ShowsAndSavesBothFlags()
+        Sql("DELETE FROM MST_USER_FLAG")
+        Sql("INSERT INTO MST_USER_FLAG (is_use1, is_use2, name1, name2) VALUES (1, 0, N'要注意', N'')")
+        Dim shown As String = Nothing
+        Dim results As New List(Of DialogResult)
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormUserFlag)(Sub(f)
+                                                shown = Box(Of CheckBox)(f, "cbx_is_use1").Checked & "|" & Box(Of TextBox)(f, "tbx_name1").Text & "|" & Box(Of Panel)(f, "pnl_userflag2").Enabled
+                                                Box(Of CheckBox)(f, "cbx_is_use2").Checked = True
+                                                Box(Of TextBox)(f, "tbx_name2").Text = "DM不要"
+                                                ' Cancel keeps the screen open; OK saves and closes it.
+                                                d.Answers.Enqueue(DialogResult.Cancel)
+                                                Press(f, "btn_ok")
+                                                results.Add(f.DialogResult)
+                                                d.Answers.Enqueue(DialogResult.OK)
+                                                Press(f, "btn_ok")
+                                                results.Add(f.DialogResult)
+                                            End Sub)
+            d.RunHandler(main, "btn_Etc5_Click")
+            Assert.Empty(d.Errors)
+        End Using
+        Assert.Equal("True|要注意|False", shown)
+        Assert.Equal({DialogResult.None, DialogResult.OK}, results.ToArray())
+        Assert.Equal({"True|True|要注意|DM不要"}, RowTexts("SELECT is_use1, is_use2, name1, name2 FROM MST_USER_FLAG"))
     End Sub
 End Class

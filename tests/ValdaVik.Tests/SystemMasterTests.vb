@@ -103,20 +103,54 @@ Public Class SystemMasterTests
     End Sub
 
     <Fact>
-    Public Sub Passwords_BothFormMainButtonsOpenFormGeneralPw_WhoseReadIsHidden()
-        Using pw As New ValdaVik.FormGeneralPw
-            Dim ex = I17Events.Load(pw)
-            Assert.IsType(Of SqlClient.SqlException)(ex)
-            Assert.Contains("readAdminPwInfo", ex.StackTrace)
+    Public Sub Passwords_SetsTheAdminPassword_LockMenuStopsAtThePasswordCheckHiddenColumn()
+        Sql("DELETE FROM MST_PW")
+        Sql("INSERT INTO MST_PW (code, comment, admin, lock_menu_pw) VALUES ('', '', '', '')")
+        Dim before As String = Nothing
+        Dim saved As DialogResult = DialogResult.None
+        Dim reread As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogPassWordAddEdit)(Sub(f)
+                                                         ' A repeat that differs is refused first.
+                                                         Member(Of TextBox)(f, "tbx_pw").Text = "abcd1"
+                                                         Member(Of TextBox)(f, "tbx_pw_again").Text = "abcd2"
+                                                         Press(f, "btn_set")
+                                                         Member(Of TextBox)(f, "tbx_pw_again").Text = "abcd1"
+                                                         Press(f, "btn_set")
+                                                     End Sub)
+            d.On(Of ValdaVik.DialogGeneralPwSetting)(Sub(f)
+                                                          before = Member(Of Label)(f, "lbl_pw_state_admin").Text
+                                                          Press(f, "btn_pw_admin")
+                                                          d.Answers.Enqueue(DialogResult.Yes)
+                                                          Press(f, "btn_ok")
+                                                          saved = f.DialogResult
+                                                      End Sub)
+            d.On(Of ValdaVik.DialogPasswordInput)(Sub(f)
+                                                       Member(Of TextBox)(f, "tbx_input").Text = "abcd1"
+                                                       Press(f, "btn_ok")
+                                                   End Sub)
+            d.On(Of ValdaVik.FormGeneralPw)(Sub(f)
+                                                 ' With no administrator password the lock menu only says so.
+                                                 Press(f, "btn_lock_menu")
+                                                 Press(f, "btn_pw")
+                                                 ' The screen reads the saved password back, decrypted.
+                                                 reread = CStr(Member(Of DataTable)(f, "dtPwInfo").Rows(0)("admin"))
+                                                 Press(f, "btn_lock_menu")
+                                                 Press(f, "btn_close")
+                                             End Sub)
+            d.RunHandler(main, "btn_general_pw_Click")
+            ' The password check reads the stored password by a column name that is hidden text.
+            Dim ex = ScreenDriver.Cause(d.Errors.Single())
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("DialogPasswordInput.btn_ok_Click", ex.StackTrace)
+            Assert.Contains(d.Messages, Function(m) m.Contains("管理者パスワードが設定されていません。"))
+            Assert.Contains(d.Messages, Function(m) m.Contains("エラー：パスワードが一致しません"))
         End Using
-        Using main As New ValdaVik.FormMain, d As New ModalDriver
-            For Each button In {"btn_general_pw", "btn_security_pw"}
-                Dim ex = I17Events.Click(main, "btn_general_pw_Click", Member(Of Button)(main, button))
-                Assert.NotNull(ex)
-                Assert.Contains("FormGeneralPw", ex.ToString())
-            Next
-        End Using
-        Assert.Equal(0L, Count("MST_PW"))
+        Assert.Equal("未設定", before)
+        Assert.Equal(DialogResult.OK, saved)
+        Assert.Equal("abcd1", reread)
+        Assert.NotEqual("abcd1", Value("SELECT admin FROM MST_PW"))
+        Assert.Equal("", Value("SELECT lock_menu_pw FROM MST_PW"))
     End Sub
 
     <Fact>

@@ -34,6 +34,11 @@ Public Module TestSupport
         End Using
     End Function
 
+    ''' <summary>Each row a query returns, its values joined by "|".</summary>
+    Public Function RowTexts(text As String) As String()
+        Return Rows(text).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
     ''' <summary>A private or friend field of a screen (its controls are Friend WithEvents properties).</summary>
     Public Function Member(Of T)(target As Object, name As String) As T
         Dim flags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public

@@ -1,14 +1,14 @@
-' My.Resources.Def: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.Def: the font families FormUserFlag uses.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class Def
         Friend Shared ReadOnly Property FontName2() As String
             Get
-                Return Global.W.ap.FontName2()
+                Return "Meiryo UI"
             End Get
         End Property
         Friend Shared ReadOnly Property FontName3() As String
             Get
-                Return Global.W.ap.FontName3()
+                Return "Meiryo UI"
             End Get
         End Property
     End Class

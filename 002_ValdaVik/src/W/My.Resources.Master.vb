@@ -1,9 +1,9 @@
-' My.Resources.Master: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.Master: the control names the master screens share.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class Master
         Friend Shared ReadOnly Property btn_dummy_Name() As String
             Get
-                Return Global.W.ap.btn_dummy_Name()
+                Return "btn_dummy"
             End Get
         End Property
     End Class

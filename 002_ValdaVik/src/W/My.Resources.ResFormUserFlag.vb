@@ -1,99 +1,99 @@
-' My.Resources.ResFormUserFlag: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.ResFormUserFlag: the captions and control names of FormUserFlag.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class ResFormUserFlag
         Friend Shared ReadOnly Property pnl_btns_Name() As String
             Get
-                Return Global.W.ap.pnl_btns_Name()
+                Return "pnl_btns"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_ok_Name() As String
             Get
-                Return Global.W.ap.btn_ok_Name()
+                Return "btn_ok"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_cancel_Name() As String
             Get
-                Return Global.W.ap.btn_cancel_Name()
+                Return "btn_cancel"
             End Get
         End Property
         Friend Shared ReadOnly Property GroupBox_Name() As String
             Get
-                Return Global.W.ap.GroupBox_Name()
+                Return "GroupBox1"
             End Get
         End Property
         Friend Shared ReadOnly Property GroupBox_Text() As String
             Get
-                Return Global.W.ap.GroupBox_Text()
+                Return "ユーザーフラグ1"
             End Get
         End Property
         Friend Shared ReadOnly Property pnl_userflag1_Name() As String
             Get
-                Return Global.W.ap.pnl_userflag1_Name()
+                Return "pnl_userflag1"
             End Get
         End Property
         Friend Shared ReadOnly Property tbx_name1_Name() As String
             Get
-                Return Global.W.ap.tbx_name1_Name()
+                Return "tbx_name1"
             End Get
         End Property
         Friend Shared ReadOnly Property Label_Name() As String
             Get
-                Return Global.W.ap.Label_Name()
+                Return "Label1"
             End Get
         End Property
         Friend Shared ReadOnly Property cbx_is_use1_Name() As String
             Get
-                Return Global.W.ap.cbx_is_use1_Name()
+                Return "cbx_is_use1"
             End Get
         End Property
         Friend Shared ReadOnly Property GroupBox_Name2() As String
             Get
-                Return Global.W.ap.GroupBox_Name2()
+                Return "GroupBox2"
             End Get
         End Property
         Friend Shared ReadOnly Property GroupBox_Text2() As String
             Get
-                Return Global.W.ap.GroupBox_Text2()
+                Return "ユーザーフラグ2"
             End Get
         End Property
         Friend Shared ReadOnly Property pnl_userflag2_Name() As String
             Get
-                Return Global.W.ap.pnl_userflag2_Name()
+                Return "pnl_userflag2"
             End Get
         End Property
         Friend Shared ReadOnly Property tbx_name2_Name() As String
             Get
-                Return Global.W.ap.tbx_name2_Name()
+                Return "tbx_name2"
             End Get
         End Property
         Friend Shared ReadOnly Property Label_Name2() As String
             Get
-                Return Global.W.ap.Label_Name2()
+                Return "Label2"
             End Get
         End Property
         Friend Shared ReadOnly Property cbx_is_use2_Name() As String
             Get
-                Return Global.W.ap.cbx_is_use2_Name()
+                Return "cbx_is_use2"
             End Get
         End Property
         Friend Shared ReadOnly Property Label_Name3() As String
             Get
-                Return Global.W.ap.Label_Name3()
+                Return "Label3"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_dummy_Name() As String
             Get
-                Return Global.W.ap.btn_dummy_Name()
+                Return "btn_dummy"
             End Get
         End Property
         Friend Shared ReadOnly Property Name() As String
             Get
-                Return Global.W.ap.Name()
+                Return "FormUserFlag"
             End Get
         End Property
         Friend Shared ReadOnly Property Text() As String
             Get
-                Return Global.W.ap.Text()
+                Return "ユーザーフラグ"
             End Get
         End Property
     End Class

@@ -1,74 +1,74 @@
-' My.Resources.Resource: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.Resource: the captions and control names of FormGeneralPw and DialogGeneralPwLockMenu.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class Resource
         Friend Shared ReadOnly Property str_Asterisk() As String
             Get
-                Return Global.W.ap.str_Asterisk()
+                Return "*"
             End Get
         End Property
         Friend Shared ReadOnly Property str_Disable() As String
             Get
-                Return Global.W.ap.str_Disable()
+                Return "無効"
             End Get
         End Property
         Friend Shared ReadOnly Property pnl_btns_Name() As String
             Get
-                Return Global.W.ap.pnl_btns_Name()
+                Return "pnl_btns"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_close_Font() As String
             Get
-                Return Global.W.ap.btn_close_Font()
+                Return "Meiryo UI"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_close_Name() As String
             Get
-                Return Global.W.ap.btn_close_Name()
+                Return "btn_close"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_close_Text() As String
             Get
-                Return Global.W.ap.btn_close_Text()
+                Return "閉じる"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_pw_Name() As String
             Get
-                Return Global.W.ap.btn_pw_Name()
+                Return "btn_pw"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_pw_Text() As String
             Get
-                Return Global.W.ap.btn_pw_Text()
+                Return "パスワード設定"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_lock_menu_Name() As String
             Get
-                Return Global.W.ap.btn_lock_menu_Name()
+                Return "btn_lock_menu"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_lock_menu_Text() As String
             Get
-                Return Global.W.ap.btn_lock_menu_Text()
+                Return "ロックメニュー設定"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_dummy_Name() As String
             Get
-                Return Global.W.ap.btn_dummy_Name()
+                Return "btn_dummy"
             End Get
         End Property
         Friend Shared ReadOnly Property Gothic9() As String
             Get
-                Return Global.W.ap.Gothic9()
+                Return "MS UI Gothic"
             End Get
         End Property
         Friend Shared ReadOnly Property FormGeneralPw_Name() As String
             Get
-                Return Global.W.ap.FormGeneralPw_Name()
+                Return "FormGeneralPw"
             End Get
         End Property
         Friend Shared ReadOnly Property FormGeneralPw_Text() As String
             Get
-                Return Global.W.ap.FormGeneralPw_Text()
+                Return "パスワード"
             End Get
         End Property
     End Class

@@ -1,264 +1,264 @@
-' My.Resources.Resource: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.Resource: the captions, control names and messages of FormVetStaff.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class Resource
         Friend Shared ReadOnly Property FontName() As String
             Get
-                Return Global.W.ap.FontName()
+                Return "Meiryo UI"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_ok() As String
             Get
-                Return Global.W.ap.btn_ok()
+                Return "btn_ok"
             End Get
         End Property
         Friend Shared ReadOnly Property ript_ok() As String
             Get
-                Return Global.W.ap.ript_ok()
+                Return "OK"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_cancel() As String
             Get
-                Return Global.W.ap.btn_cancel()
+                Return "btn_cancel"
             End Get
         End Property
         Friend Shared ReadOnly Property ript_cancel() As String
             Get
-                Return Global.W.ap.ript_cancel()
+                Return "キャンセル"
             End Get
         End Property
         Friend Shared ReadOnly Property c1fg_vet() As String
             Get
-                Return Global.W.ap.c1fg_vet()
+                Return "c1fg_vet"
             End Get
         End Property
         Friend Shared ReadOnly Property c1fg_staff() As String
             Get
-                Return Global.W.ap.c1fg_staff()
+                Return "c1fg_staff"
             End Get
         End Property
         Friend Shared ReadOnly Property Label3() As String
             Get
-                Return Global.W.ap.Label3()
+                Return "Label3"
             End Get
         End Property
         Friend Shared ReadOnly Property symbol_colon() As String
             Get
-                Return Global.W.ap.symbol_colon()
+                Return "："
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_vet_by_attending() As String
             Get
-                Return Global.W.ap.lbl_vet_by_attending()
+                Return "lbl_vet_by_attending"
             End Get
         End Property
         Friend Shared ReadOnly Property boolean_batu() As String
             Get
-                Return Global.W.ap.boolean_batu()
+                Return "×"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_delete_vet() As String
             Get
-                Return Global.W.ap.btn_delete_vet()
+                Return "btn_delete_vet"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_delete() As String
             Get
-                Return Global.W.ap.btn_delete()
+                Return "削除"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_edit_vet() As String
             Get
-                Return Global.W.ap.btn_edit_vet()
+                Return "btn_edit_vet"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_edit() As String
             Get
-                Return Global.W.ap.btn_edit()
+                Return "編集"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_add_vet() As String
             Get
-                Return Global.W.ap.btn_add_vet()
+                Return "btn_add_vet"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_add() As String
             Get
-                Return Global.W.ap.btn_add()
+                Return "追加"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_delete_staff() As String
             Get
-                Return Global.W.ap.btn_delete_staff()
+                Return "btn_delete_staff"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_edit_staff() As String
             Get
-                Return Global.W.ap.btn_edit_staff()
+                Return "btn_edit_staff"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_add_staff() As String
             Get
-                Return Global.W.ap.btn_add_staff()
+                Return "btn_add_staff"
             End Get
         End Property
         Friend Shared ReadOnly Property Label2() As String
             Get
-                Return Global.W.ap.Label2()
+                Return "Label2"
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_name_eng_vet() As String
             Get
-                Return Global.W.ap.lbl_name_eng_vet()
+                Return "略称は半角数字で入力します。担当医を選ぶときに表示されます。"
             End Get
         End Property
         Friend Shared ReadOnly Property vet_info() As String
             Get
-                Return Global.W.ap.vet_info()
+                Return "GroupBox1"
             End Get
         End Property
         Friend Shared ReadOnly Property text_vet_info() As String
             Get
-                Return Global.W.ap.text_vet_info()
+                Return "獣医師"
             End Get
         End Property
         Friend Shared ReadOnly Property Label7() As String
             Get
-                Return Global.W.ap.Label7()
+                Return "Label7"
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_vet_owner_name() As String
             Get
-                Return Global.W.ap.lbl_vet_owner_name()
+                Return "氏名は帳票に印字されます。"
             End Get
         End Property
         Friend Shared ReadOnly Property Label6() As String
             Get
-                Return Global.W.ap.Label6()
+                Return "Label6"
             End Get
         End Property
         Friend Shared ReadOnly Property Label5() As String
             Get
-                Return Global.W.ap.Label5()
+                Return "Label5"
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_vet_tel_no() As String
             Get
-                Return Global.W.ap.lbl_vet_tel_no()
+                Return "肩書はカルテの表題に使われます。"
             End Get
         End Property
         Friend Shared ReadOnly Property Label4() As String
             Get
-                Return Global.W.ap.Label4()
+                Return "Label4"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_info() As String
             Get
-                Return Global.W.ap.staff_info()
+                Return "GroupBox2"
             End Get
         End Property
         Friend Shared ReadOnly Property text_staff_info() As String
             Get
-                Return Global.W.ap.text_staff_info()
+                Return "職員"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_dummy() As String
             Get
-                Return Global.W.ap.btn_dummy()
+                Return "btn_dummy"
             End Get
         End Property
         Friend Shared ReadOnly Property FormVetStaff() As String
             Get
-                Return Global.W.ap.FormVetStaff()
+                Return "FormVetStaff"
             End Get
         End Property
         Friend Shared ReadOnly Property text_addPage() As String
             Get
-                Return Global.W.ap.text_addPage()
+                Return "獣医師・職員"
             End Get
         End Property
         Friend Shared ReadOnly Property boolean_circle() As String
             Get
-                Return Global.W.ap.boolean_circle()
+                Return "○"
             End Get
         End Property
         Friend Shared ReadOnly Property regist_confirm() As String
             Get
-                Return Global.W.ap.regist_confirm()
+                Return "獣医師・職員を登録します。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property cap_confirm() As String
             Get
-                Return Global.W.ap.cap_confirm()
+                Return "確認"
             End Get
         End Property
         Friend Shared ReadOnly Property cancel_confirm() As String
             Get
-                Return Global.W.ap.cancel_confirm()
+                Return "変更内容を破棄して閉じます。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property addComplete() As String
             Get
-                Return Global.W.ap.addComplete()
+                Return "獣医師を追加しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property notice_EditRow1() As String
             Get
-                Return Global.W.ap.notice_EditRow1()
+                Return "編集する行を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property notice_EditRow2() As String
             Get
-                Return Global.W.ap.notice_EditRow2()
+                Return "行の選択"
             End Get
         End Property
         Friend Shared ReadOnly Property editComplete() As String
             Get
-                Return Global.W.ap.editComplete()
+                Return "獣医師を編集しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property notice_DeleteRow1() As String
             Get
-                Return Global.W.ap.notice_DeleteRow1()
+                Return "削除する行を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property notice_DeleteRow2() As String
             Get
-                Return Global.W.ap.notice_DeleteRow2()
+                Return "行の選択"
             End Get
         End Property
         Friend Shared ReadOnly Property delete_confirm() As String
             Get
-                Return Global.W.ap.delete_confirm()
+                Return "「"
             End Get
         End Property
         Friend Shared ReadOnly Property delete_confirm_end() As String
             Get
-                Return Global.W.ap.delete_confirm_end()
+                Return "」を削除します。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property delete_confirm_cap() As String
             Get
-                Return Global.W.ap.delete_confirm_cap()
+                Return "削除の確認"
             End Get
         End Property
         Friend Shared ReadOnly Property deleteComplete() As String
             Get
-                Return Global.W.ap.deleteComplete()
+                Return "獣医師を削除しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_add_complete() As String
             Get
-                Return Global.W.ap.staff_add_complete()
+                Return "職員を追加しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_edit_complete() As String
             Get
-                Return Global.W.ap.staff_edit_complete()
+                Return "職員を編集しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property staff_delete_complete() As String
             Get
-                Return Global.W.ap.staff_delete_complete()
+                Return "職員を削除しました。"
             End Get
         End Property
     End Class
