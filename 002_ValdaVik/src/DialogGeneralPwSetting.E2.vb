@@ -1,4 +1,4 @@
-' DialogGeneralPwSetting: names its pieces use and none declares. the messages, captions and MST_PW columns, connections W.ad.W, the key W.ad.CryptKey.
+' DialogGeneralPwSetting: names its pieces use and none declares: the messages, captions and MST_PW columns, connections W.ad.W, the key W.ad.CryptKey.
 Partial Class DialogGeneralPwSetting
     Friend Shared ReadOnly Property msg_ins() As String
         Get

@@ -1,4 +1,4 @@
-' FormCustNumbering: names its pieces use and none declares. the MST_GENERAL columns of the customer numbering setting, connections W.ad.W.
+' FormCustNumbering: names its pieces use and none declares: the MST_GENERAL columns of the customer numbering setting, connections W.ad.W.
 Partial Class FormCustNumbering
 
 
