@@ -768,6 +768,7 @@ namespace EvviZo
 
 		private void frm_selectday_nomi_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
 		{
+			FormClosed_add_NewNomi(sender, e);
 		}
 	}
 }

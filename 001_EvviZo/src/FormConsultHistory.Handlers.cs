@@ -206,6 +206,7 @@ namespace EvviZo
 
 		private void FormClosed_selectedDayNomi(object sender, FormClosingEventArgs e)
 		{
+			NomiAddEdit_FormClosing(sender, e);
 		}
 
 		private void GrdByoto_KeyUp(object sender, KeyEventArgs e)
@@ -270,22 +271,36 @@ namespace EvviZo
 
 		private void benExamButton_Click(object sender, EventArgs e)
 		{
+			printBenCertificate_Click(sender, e);
 		}
 
 		private void bkDelButton_Click(object sender, EventArgs e)
 		{
+			RemoveHistoryItem((string)global::g.kk.anqd(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void bkEditButton_Click(object sender, EventArgs e)
 		{
+			benExamItem_Click(sender, e);
 		}
 
 		private void bkGrid_SelChange(object sender, EventArgs e)
 		{
+			// The selected stool exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvq).
+			int index = bkGrid.Row - bkGrid.Rows.Fixed;
+			object id = index >= 0 && mvq != null && index < mvq.Rows.Count ? mvq.Rows[index][(string)global::g.kk.anqy()] : null;
+			benExamButton.Tag = id;
+			bkDelButton.Tag = id;
+			bkEditButton.Tag = id;
 		}
 
 		private void bkNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			FormSelectConsultDay selectDay = new FormSelectConsultDay();
+			selectDay.Tag = "ben_exam";
+			selectDay.Location = bkNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, bkNewDropDownButton.Height - 2));
+			selectDay.FormClosed += FormClosed_Chushi_AdviceSave;
+			selectDay.Show();
 		}
 
 		private void btnAairy_Click(object sender, EventArgs e)
@@ -410,10 +425,31 @@ namespace EvviZo
 
 		private void ekarteKensaAddDropDownButton_Click(object sender, EventArgs e)
 		{
+			ekarteKensaComboBox.DroppedDown = true;
 		}
 
 		private void ekarteKensaComboBox_SelectionChangeCommitted(object sender, EventArgs e)
 		{
+			// The chosen exam is added to the consult day the e-karte shows.
+			string day = wqv();
+			switch (ekarteKensaComboBox.SelectedIndex)
+			{
+				case 0:
+					Z(day);
+					break;
+				case 1:
+					I(day);
+					break;
+				case 2:
+					Y(day);
+					break;
+				case 3:
+					n(day);
+					break;
+				case 4:
+					k(day);
+					break;
+			}
 		}
 
 		private void ekarteMedRecAddButton_Click(object sender, EventArgs e)
@@ -470,10 +506,31 @@ namespace EvviZo
 
 		private void ekarteYobouAddDropDownButton_Click(object sender, EventArgs e)
 		{
+			ekarteYobouComboBox.DroppedDown = true;
 		}
 
 		private void ekarteYobouComboBox_SelectionChangeCommitted(object sender, EventArgs e)
 		{
+			// The chosen prevention is added to the consult day the e-karte shows.
+			string day = wqv();
+			switch (ekarteYobouComboBox.SelectedIndex)
+			{
+				case 0:
+					if (K(day))
+					{
+						U(day);
+					}
+					break;
+				case 1:
+					__n4b227777d4dd1fc61c6f884f(day);
+					break;
+				case 2:
+					i(day);
+					break;
+				case 3:
+					l(day);
+					break;
+			}
 		}
 
 		private void ektePdfAddButton_Click(object sender, EventArgs e)
@@ -486,6 +543,9 @@ namespace EvviZo
 
 		private void fiDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			DropDownSelectDataNonePvnt dropDown = new DropDownSelectDataNonePvnt(fiDropDownButton.PointToScreen(new System.Drawing.Point(-1, fiDropDownButton.Height - 2)), "");
+			dropDown.FormClosed += DropDownFilaria_FormClosed;
+			dropDown.Show();
 		}
 
 		private void fkDateLabel_TextChanged(object sender, EventArgs e)
@@ -494,22 +554,36 @@ namespace EvviZo
 
 		private void fkDelButton_Click(object sender, EventArgs e)
 		{
+			RemoveHistoryItem((string)global::g.kk.anqn(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void fkGrid_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
 		{
+			ExamGrid_OwnerDrawCell(sender, e);
 		}
 
 		private void fkGrid_SelChange(object sender, EventArgs e)
 		{
+			// The selected filaria exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvi).
+			int index = fkGrid.Row - fkGrid.Rows.Fixed;
+			object id = index >= 0 && mvi != null && index < mvi.Rows.Count ? mvi.Rows[index][(string)global::g.kk.anqv()] : null;
+			fkPrintButton.Tag = id;
+			fkDelButton.Tag = id;
+			fkEditButton.Tag = id;
 		}
 
 		private void fkNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			FormSelectConsultDay selectDay = new FormSelectConsultDay();
+			selectDay.Tag = "fila_exam";
+			selectDay.Location = fkNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, fkNewDropDownButton.Height - 2));
+			selectDay.FormClosed += FormClosed_Chushi_AdviceSave;
+			selectDay.Show();
 		}
 
 		private void fkPrintButton_Click(object sender, EventArgs e)
 		{
+			wa(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void g5(object sender, EventArgs e)
@@ -522,6 +596,7 @@ namespace EvviZo
 
 		private void h(object sender, FormClosingEventArgs e)
 		{
+			FilariaExamAdd_FormClosing(sender, e);
 		}
 
 		private void historyGrid_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
@@ -546,18 +621,35 @@ namespace EvviZo
 
 		private void kngraphCloseButton_Click(object sender, EventArgs e)
 		{
+			__n2c624232cdd221771294dfbb(false);
 		}
 
 		private void kyDelButton_Click(object sender, EventArgs e)
 		{
+			RemoveHistoryItem((string)global::g.kk.anpq(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void kyDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			frm_selectday_ky = new FormSelectConsultDay();
+			frm_selectday_ky.Location = kyDropDownButton.PointToScreen(new System.Drawing.Point(-1, kyDropDownButton.Height - 2));
+			frm_selectday_ky.FormClosed += (closedSender, closedArgs) =>
+			{
+				FormSelectConsultDay selectDay = (FormSelectConsultDay)closedSender;
+				bool isOk = selectDay.is_ok;
+				string selectedDay = selectDay.selected_day;
+				selectDay.Dispose();
+				if (isOk)
+				{
+					l(selectedDay);
+				}
+			};
+			frm_selectday_ky.Show();
 		}
 
 		private void kyPrintButton_Click(object sender, EventArgs e)
 		{
+			vaccineCertificateSettingToolStripMenuItem2(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void lblTerm_Click(object sender, EventArgs e)
@@ -586,46 +678,80 @@ namespace EvviZo
 
 		private void nkDelButton_Click(object sender, EventArgs e)
 		{
+			RemoveHistoryItem((string)global::g.kk.anqj(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nkGrid_SelChange(object sender, EventArgs e)
 		{
+			// The selected cat exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvk).
+			int index = nkGrid.Row - nkGrid.Rows.Fixed;
+			object id = index >= 0 && mvk != null && index < mvk.Rows.Count ? mvk.Rows[index][(string)global::g.kk.anqw()] : null;
+			nkPrintButton.Tag = id;
+			nkDelButton.Tag = id;
+			nkEditButton.Tag = id;
 		}
 
 		private void nkNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			FormSelectConsultDay selectDay = new FormSelectConsultDay();
+			selectDay.Tag = "neko_exam";
+			selectDay.Location = nkNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, nkNewDropDownButton.Height - 2));
+			selectDay.FormClosed += FormClosed_Chushi_AdviceSave;
+			selectDay.Show();
 		}
 
 		private void nkPrintButton_Click(object sender, EventArgs e)
 		{
+			wc(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nomiDelButton_Click(object sender, EventArgs e)
 		{
+			RemoveHistoryItem((string)global::g.kk.anpt(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nomiDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			frm_selectday_nomi = new FormSelectConsultDay();
+			frm_selectday_nomi.Location = nomiDropDownButton.PointToScreen(new System.Drawing.Point(-1, nomiDropDownButton.Height - 2));
+			frm_selectday_nomi.Show();
 		}
 
 		private void nomiPrintButton_Click(object sender, EventArgs e)
 		{
+			exportConsultCertificateNomi(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nyDelButton_Click(object sender, EventArgs e)
 		{
+			RemoveHistoryItem((string)global::g.kk.anqg(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nyEditButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			T(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nyGrid_SelChange(object sender, EventArgs e)
 		{
+			// The selected urine exam goes to the panel's delete and edit buttons (grid row N is row N - 1 of mvm).
+			int index = nyGrid.Row - nyGrid.Rows.Fixed;
+			object id = index >= 0 && mvm != null && index < mvm.Rows.Count ? mvm.Rows[index][(string)global::g.kk.anqx()] : null;
+			nyDelButton.Tag = id;
+			nyEditButton.Tag = id;
 		}
 
 		private void nyNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			FormSelectConsultDay selectDay = new FormSelectConsultDay();
+			selectDay.Tag = "nyo_exam";
+			selectDay.Location = nyNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, nyNewDropDownButton.Height - 2));
+			selectDay.FormClosed += FormClosed_Chushi_AdviceSave;
+			selectDay.Show();
 		}
 
 		private void sJ(object sender, EventArgs e)
@@ -658,6 +784,9 @@ namespace EvviZo
 
 		private void vaNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
+			DropDownSelectDataNonePvnt dropDown = new DropDownSelectDataNonePvnt(vaNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, vaNewDropDownButton.Height - 2)), "");
+			dropDown.FormClosed += DropDownVaccine_FormClosed;
+			dropDown.Show();
 		}
 
 		private void w4(object sender, KeyPressEventArgs e)
@@ -831,6 +960,7 @@ namespace EvviZo
 
 		private void W(object sender, FormClosingEventArgs e)
 		{
+			KyokenAddEdit_FormClosing(sender, e);
 		}
 
 		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosingEventArgs e)

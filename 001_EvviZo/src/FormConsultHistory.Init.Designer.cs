@@ -1801,12 +1801,16 @@ namespace EvviZo
 			ekarteKensaComboBox.Location = new Point(296, 72);
 			ekarteKensaComboBox.Name = "ekarteKensaComboBox";
 			ekarteKensaComboBox.Size = new Size(120, 22);
+			ekarteKensaComboBox.DropDownStyle = ComboBoxStyle.DropDownList;
+			ekarteKensaComboBox.Items.AddRange(new object[] { "項目別検査", "フィラリア検査", "ニャーニャー検査", "尿検査", "便検査" });
 			// 
 			// ekarteYobouComboBox
 			// 
 			ekarteYobouComboBox.Location = new Point(422, 72);
 			ekarteYobouComboBox.Name = "ekarteYobouComboBox";
 			ekarteYobouComboBox.Size = new Size(120, 22);
+			ekarteYobouComboBox.DropDownStyle = ComboBoxStyle.DropDownList;
+			ekarteYobouComboBox.Items.AddRange(new object[] { "ワクチン", "フィラリア", "ノミ・ダニ", "狂犬病" });
 			// 
 			// ekarteMsgNonKarteLabel
 			// 

@@ -22,13 +22,13 @@ namespace EvviZo
 		// .16.cs:86
 		private bool __n2c624232cdd221771294dfbb(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.__n2c624232cdd221771294dfbb");
+			return a((string)global::g.kk.anpq(), p0);
 		}
 
 		// .9.designer.cs:536
 		private void __n2c624232cdd221771294dfbb(bool p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.__n2c624232cdd221771294dfbb");
+			graphPanel.Visible = p0;
 		}
 
 		// .16.cs:533
@@ -214,7 +214,23 @@ namespace EvviZo
 		// .7.cs:372, .7.cs:392, .7.cs:400
 		private bool CheckIsConsultDate(string p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.CheckIsConsultDate");
+			if (p0 == "fila_exam")
+			{
+				return v(p1);
+			}
+			if (p0 == "neko_exam")
+			{
+				return G(p1);
+			}
+			if (p0 == "nyo_exam")
+			{
+				return a((string)global::g.kk.anqg(), p1);
+			}
+			if (p0 == "ben_exam")
+			{
+				return a((string)global::g.kk.anqd(), p1);
+			}
+			return false;
 		}
 
 		// .10.cs:757
@@ -280,7 +296,7 @@ namespace EvviZo
 		// .7.cs:34, .7.cs:360
 		private bool CheckSelectedDate(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.CheckSelectedDate");
+			return K(p0);
 		}
 
 		// .18.Designer.cs:551
@@ -418,13 +434,29 @@ namespace EvviZo
 		// .15.cs:638, .8.Designer.cs:671
 		private bool G(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.G");
+			return a((string)global::g.kk.anqj(), p0);
 		}
 
 		// .7.cs:347
 		private C1.Win.C1FlexGrid.C1FlexGrid getCurrentActiveGridView(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.getCurrentActiveGridView");
+			if (p0 == "fila_exam")
+			{
+				return fkGrid;
+			}
+			if (p0 == "neko_exam")
+			{
+				return nkGrid;
+			}
+			if (p0 == "nyo_exam")
+			{
+				return nyGrid;
+			}
+			if (p0 == "ben_exam")
+			{
+				return bkGrid;
+			}
+			return null;
 		}
 
 		// .5.cs:101
@@ -508,13 +540,25 @@ namespace EvviZo
 		// .7.cs:37
 		private bool isExistNomi(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.isExistNomi");
+			return wuw(p0);
 		}
 
 		// .15.cs:602, .15.cs:622, .15.cs:645, .15.cs:659
 		private bool K(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.K");
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					return GetHistoryId(p0, connection.CreateCommand()) != -1;
+				}
+			}
+			catch (Exception ex)
+			{
+				System.Windows.Forms.MessageBox.Show(ex.Message);
+				return false;
+			}
 		}
 
 		// .16.Designer.cs:442
@@ -748,7 +792,8 @@ namespace EvviZo
 		// .6.cs:270, .6.cs:293, .6.cs:383
 		private void U(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.U");
+			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(mta, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
+			dialog.ShowDialog(this);
 		}
 
 		// .15.cs:112, 2.cs:532
@@ -784,7 +829,7 @@ namespace EvviZo
 		// .15.cs:615, .8.Designer.cs:626
 		private bool v(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.v");
+			return a((string)global::g.kk.anqn(), p0);
 		}
 
 		// .17.cs:350
@@ -832,7 +877,23 @@ namespace EvviZo
 		// .15.cs:142, .8.Designer.cs:644, .9.cs:215
 		private void wa(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wa");
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			// The pet's filaria exams are read again (x), then the certificate opens for the exam.
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			{
+				connection.Open();
+				x(connection.CreateCommand());
+			}
+			System.Data.DataRow[] rows = mvi.Select((string)global::g.kk.anqv() + " = " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			if (rows.Length > 0)
+			{
+				object printType = rows[0][(string)global::g.kk.aher()];
+				FormPrintSettingCertificate dialog = new FormPrintSettingCertificate(FormPrintSettingCertificate.FILAKENSA, printType is DBNull ? "" : Microsoft.VisualBasic.CompilerServices.Conversions.ToString(printType), false);
+				dialog.ShowDialog(this);
+			}
 		}
 
 		// .15.cs:220
@@ -1084,7 +1145,7 @@ namespace EvviZo
 		// .12.designer.cs:501, .6.cs:62, .8.Designer.cs:426, .8.Designer.cs:733
 		private string wqv()
 		{
-			throw new NotSupportedException("FormConsultHistory.wqv");
+			return ekarteConsultDateLabel.Text;
 		}
 
 		// .7.Designer.cs:941
@@ -1210,13 +1271,13 @@ namespace EvviZo
 		// .16.cs:23, .6.cs:527, .6.cs:556
 		private bool wuv(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wuv");
+			return a((string)global::g.kk.anpv(), p0);
 		}
 
 		// .16.cs:57
 		private bool wuw(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wuw");
+			return a((string)global::g.kk.anpt(), p0);
 		}
 
 		// .13.cs:174

@@ -1,0 +1,212 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Threading;
+using System.Windows.Forms;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// The e-karte's prevention kinds (vaccine, filaria, flea, rabies), its exams and the certificates,
+	// opened as the program opens the karte of a pet. A new entry makes sure the chosen day has its
+	// consult, whose connection comes from w.ac (blocked): the karte shows that stop as its own
+	// message and opens no entry dialog. Where a method names a w.ac table itself, the stop comes as
+	// the method is entered, before its own error handling, and reaches the application's thread
+	// exception handler as a close event's exception does.
+	public class KartePreventionTests
+	{
+		private const string WacStop = "The type initializer for 'App.Settings.AppConfig' threw an exception.";
+
+		private static FormConsultHistory OpenKarte()
+		{
+			MDIParentStart main = Reflect.ShowScreen(Reflect.Mode("MODE_CONSULTHISTORY"));
+			FormConsultHistory karte = main.childFormConsultHistory;
+			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
+			Reflect.Set(pet, "w", 7);
+			Reflect.Set(karte, "mta", pet);
+			return karte;
+		}
+
+		// Presses the button as its MouseClick raises it and returns the pop-up it opens.
+		private static T Press<T>(FormConsultHistory karte, string handler, string button) where T : Form
+		{
+			Control control = (Control)Reflect.Get(karte, button);
+			return Opened<T>(() => Reflect.Call(karte, handler, control, new MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)));
+		}
+
+		private static T Opened<T>(Action action) where T : Form
+		{
+			List<Form> before = Application.OpenForms.Cast<Form>().ToList();
+			action();
+			return Application.OpenForms.OfType<T>().Single(f => !before.Contains(f));
+		}
+
+		// The day picked on the calendar, then its OK, which closes it.
+		private static void PickDay(FormSelectConsultDay calendar, string day)
+		{
+			Reflect.Set(Reflect.Get(calendar, "pkscal"), "SelectedDay", day);
+			Reflect.Click(calendar, "btn_ok_Click");
+		}
+
+		// Runs the user's step; returns the message boxes' texts and the exceptions that reached the
+		// application's thread exception handler.
+		private static List<string> Run(Action step, List<Exception> stops)
+		{
+			ThreadExceptionEventHandler handler = (s, e) => stops.Add(e.Exception);
+			Application.ThreadException += handler;
+			try
+			{
+				using (ModalCloser closer = new ModalCloser())
+				{
+					step();
+					return closer.Seen.Select(f => Convert.ToString(Reflect.Get(f, "msgbox_text"))).ToList();
+				}
+			}
+			finally
+			{
+				Application.ThreadException -= handler;
+			}
+		}
+
+		// 新規 → 今日. The vaccine's choice handler names the vaccine kinds from w.ac.
+		[Fact]
+		public void VaccineNewForTodayStopsAtTheVaccineKinds()
+		{
+			FormConsultHistory karte = OpenKarte();
+			DropDownSelectDataNonePvnt choice = Press<DropDownSelectDataNonePvnt>(karte, "vaNewDropDownButton_MouseClick", "vaNewDropDownButton");
+			List<Exception> stops = new List<Exception>();
+			List<string> messages = Run(() =>
+			{
+				Reflect.Click(choice, "lbl_today_Click");
+				choice.Close();
+			}, stops);
+
+			Assert.True(choice.is_today);
+			Assert.Empty(messages);
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+		}
+
+		// 新規 → 日付指定: the calendar opens, and the picked day goes to the consult check.
+		[Fact]
+		public void FilariaNewOnAChosenDayStopsAtTheConsultDay()
+		{
+			FormConsultHistory karte = OpenKarte();
+			DropDownSelectDataNonePvnt choice = Press<DropDownSelectDataNonePvnt>(karte, "fiDropDownButton_MouseClick", "fiDropDownButton");
+			Reflect.Click(choice, "lbl_setday_Click");
+			FormSelectConsultDay calendar = Opened<FormSelectConsultDay>(choice.Close);
+			List<Exception> stops = new List<Exception>();
+
+			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10"), stops));
+			Assert.Empty(stops);
+		}
+
+		[Fact]
+		public void FleaNewOnAChosenDayStopsAtTheConsultDay()
+		{
+			FormConsultHistory karte = OpenKarte();
+			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, "nomiDropDownButton_MouseClick", "nomiDropDownButton");
+			List<Exception> stops = new List<Exception>();
+
+			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10"), stops));
+			Assert.Empty(stops);
+		}
+
+		// The rabies entry first looks whether the day's consult lists a rabies record; that look-up
+		// names the consult table from w.ac.
+		[Fact]
+		public void RabiesNewOnAChosenDayStopsAtTheDaysRecord()
+		{
+			FormConsultHistory karte = OpenKarte();
+			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, "kyDropDownButton_MouseClick", "kyDropDownButton");
+			List<Exception> stops = new List<Exception>();
+
+			Assert.Empty(Run(() => PickDay(calendar, "2027/02/10"), stops));
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+		}
+
+		// A new exam's calendar carries the exam's key to the exam dialogs' opener.
+		[Theory]
+		[InlineData("fkNewDropDownButton_MouseClick", "fkNewDropDownButton", "fila_exam")]
+		[InlineData("nkNewDropDownButton_MouseClick", "nkNewDropDownButton", "neko_exam")]
+		[InlineData("nyNewDropDownButton_MouseClick", "nyNewDropDownButton", "nyo_exam")]
+		[InlineData("bkNewDropDownButton_MouseClick", "bkNewDropDownButton", "ben_exam")]
+		public void ExamNewOnAChosenDayStopsAtTheConsultDay(string handler, string button, string exam)
+		{
+			FormConsultHistory karte = OpenKarte();
+			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, handler, button);
+			List<Exception> stops = new List<Exception>();
+
+			Assert.Equal(exam, calendar.Tag);
+			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10"), stops));
+			Assert.Empty(stops);
+		}
+
+		// The e-karte's add lists: the chosen kind goes to the consult day the karte shows. Vaccine and
+		// the itemised exam go straight to the day's consult (own message); flea and the cat exam first
+		// look for the day's record, which names the consult table from w.ac.
+		[Theory]
+		[InlineData("ekarteYobouAddDropDownButton_Click", "ekarteYobouComboBox", 0, true)]
+		[InlineData("ekarteYobouAddDropDownButton_Click", "ekarteYobouComboBox", 2, false)]
+		[InlineData("ekarteKensaAddDropDownButton_Click", "ekarteKensaComboBox", 0, true)]
+		[InlineData("ekarteKensaAddDropDownButton_Click", "ekarteKensaComboBox", 2, false)]
+		public void EkarteAddStopsAtTheShownDay(string add, string list, int kind, bool ownMessage)
+		{
+			FormConsultHistory karte = OpenKarte();
+			((Label)Reflect.Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";
+			ComboBox kinds = (ComboBox)Reflect.Get(karte, list);
+			Reflect.Click(karte, add);
+			kinds.SelectedIndex = kind;
+			kinds.DroppedDown = false;
+			List<Exception> stops = new List<Exception>();
+			if (ownMessage)
+			{
+				Assert.Equal(new[] { WacStop }, Run(() => Reflect.Click(karte, list + "_SelectionChangeCommitted"), stops));
+			}
+			else
+			{
+				Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Click(karte, list + "_SelectionChangeCommitted"));
+				Assert.IsType<TypeInitializationException>(stop.InnerException);
+			}
+		}
+
+		// Each certificate print asks for the licence first; refused, no print setting opens.
+		[Theory]
+		[InlineData("kyPrintButton_Click", "kyPrintButton")]
+		[InlineData("nomiPrintButton_Click", "nomiPrintButton")]
+		[InlineData("fkPrintButton_Click", "fkPrintButton")]
+		[InlineData("nkPrintButton_Click", "nkPrintButton")]
+		[InlineData("benExamButton_Click", "benExamButton")]
+		public void CertificatePrintIsRefusedWithoutLicence(string handler, string button)
+		{
+			FormConsultHistory karte = OpenKarte();
+			Control print = (Control)Reflect.Get(karte, button);
+			print.Tag = 3;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Reflect.Call(karte, handler, print, EventArgs.Empty);
+
+				Assert.Single(closer.Seen);
+				Assert.DoesNotContain(closer.Seen, f => f is FormPrintSettingCertificate || f is DialogPrintSettingCertiNyoBen);
+			}
+		}
+
+		// Delete removes the selected record of the kind; the item's table comes from w.ac.
+		[Theory]
+		[InlineData("kyDelButton_Click", "kyDelButton")]
+		[InlineData("nomiDelButton_Click", "nomiDelButton")]
+		[InlineData("fkDelButton_Click", "fkDelButton")]
+		[InlineData("nkDelButton_Click", "nkDelButton")]
+		[InlineData("nyDelButton_Click", "nyDelButton")]
+		[InlineData("bkDelButton_Click", "bkDelButton")]
+		public void DeleteStopsAtTheItemTable(string handler, string button)
+		{
+			FormConsultHistory karte = OpenKarte();
+			Control delete = (Control)Reflect.Get(karte, button);
+			delete.Tag = 3;
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(karte, handler, delete, EventArgs.Empty));
+
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+	}
+}
