@@ -27,9 +27,10 @@ namespace w
 			throw new System.NotSupportedException("w.e.x()");
 		}
 
+		// Releases a pop-up or dialog whose result the karte has read (as DropDownFilaria_FormClosed does with Dispose).
 		internal static void x(System.Windows.Forms.Form form)
 		{
-			throw new System.NotSupportedException("w.e.x(Form)");
+			form.Dispose();
 		}
 
 		internal static bool a(int ident, string pet_id, string org_cid)
