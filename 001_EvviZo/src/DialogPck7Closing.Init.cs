@@ -228,16 +228,26 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
-		// Load and Shown (wired in the constructor): they have no body in this tree yet; they refuse until written
-		// from the dialog's use (the pending statement counts, the duplicate patients of dupePatientArray/getAbnormal).
+		// Load: the counts of the unsettled statements held (visitors, hospitalised) and today's sales checked for
+		// patients entered more than once (dupePatientArray reports its own failure); each part shows only when it has
+		// something.
 		private void DialogPck7Closing_Load(object sender, System.EventArgs e)
 		{
-			throw new System.NotSupportedException("DialogPck7Closing.DialogPck7Closing_Load");
+			pbx_icon.Image = _spec_icon.ToBitmap();
+			int visitor = _dt_pend_spec_visitor == null ? 0 : _dt_pend_spec_visitor.Rows.Count;
+			int hosp = _dt_pend_spec_hosp == null ? 0 : _dt_pend_spec_hosp.Rows.Count;
+			lbl_spec_count_visitor.Text = visitor.ToString();
+			lbl_spec_count_hosp.Text = hosp.ToString();
+			lbl_spec_count.Text = (visitor + hosp).ToString();
+			pnl_pend_spec.Visible = visitor + hosp > 0;
+			btn_move_speclist.Enabled = visitor + hosp > 0;
+			System.Data.DataTable dupe = dupePatientArray();
+			pnl_dupe.Visible = dupe != null && dupe.Rows.Count > 0;
 		}
 
 		private void DialogPck7Closing_Shown(object sender, System.EventArgs e)
 		{
-			throw new System.NotSupportedException("DialogPck7Closing.DialogPck7Closing_Shown");
+			btn_close.Focus();
 		}
 	}
 }

@@ -162,7 +162,17 @@ namespace EvviZo {
             [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
+                global::System.EventHandler value1 = new global::System.EventHandler(this.btn_biz_repeat_Click);
+                if (_btn_biz_repeat != null)
+                {
+                    _btn_biz_repeat.Click -= value1;
+                }
+
                 _btn_biz_repeat = value;
+                if (_btn_biz_repeat != null)
+                {
+                    _btn_biz_repeat.Click += value1;
+                }
             }
         }
         internal virtual global::System.Windows.Forms.Panel pnl_spreadsheet
@@ -246,7 +256,17 @@ namespace EvviZo {
             [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set
             {
+                global::System.EventHandler value1 = new global::System.EventHandler(this.btn_biz_ryokin_no_aggr_Click);
+                if (_btn_biz_ryokin_no_aggr != null)
+                {
+                    _btn_biz_ryokin_no_aggr.Click -= value1;
+                }
+
                 _btn_biz_ryokin_no_aggr = value;
+                if (_btn_biz_ryokin_no_aggr != null)
+                {
+                    _btn_biz_ryokin_no_aggr.Click += value1;
+                }
             }
         }
         internal virtual global::System.Windows.Forms.Button btn_biz_sales_by_item_by_month
@@ -610,6 +630,46 @@ namespace EvviZo {
                 global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = EvviZo.MDIParentStart.MODE_BIZ_SALES_BY_ITEM_BY_MONTH;
                 FormSales_FormHiding(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(sender), e);
             }
+        }
+
+        // The repeat-visit and fee-item analyses have no mode of their own: they open over this menu as
+        // children of the main window. The repeat analysis' back button brings this menu forward again;
+        // the fee-item analysis sets MODE_SALES and raises FormHiding, on which the main window shows
+        // the screen of that mode.
+        private global::EvviZo.FormBizRepeat frm_biz_repeat;
+        private global::EvviZo.FormBizRyokinAggr frm_biz_ryokin_aggr;
+
+        private void btn_biz_repeat_Click(object sender, global::System.EventArgs e)
+        {
+            if (global::EvviZo.CommonFunctions.CheckPassword(global::EvviZo.CommonSettings.PasswordType.DataAnalysis))
+            {
+                if (frm_biz_repeat == null || frm_biz_repeat.IsDisposed)
+                {
+                    frm_biz_repeat = new global::EvviZo.FormBizRepeat();
+                }
+                ShowAnalysis(frm_biz_repeat);
+            }
+        }
+
+        private void btn_biz_ryokin_no_aggr_Click(object sender, global::System.EventArgs e)
+        {
+            if (global::EvviZo.CommonFunctions.CheckPassword(global::EvviZo.CommonSettings.PasswordType.DataAnalysis))
+            {
+                if (frm_biz_ryokin_aggr == null || frm_biz_ryokin_aggr.IsDisposed)
+                {
+                    frm_biz_ryokin_aggr = new global::EvviZo.FormBizRyokinAggr();
+                    frm_biz_ryokin_aggr.FormHiding += (s, ev) => global::EvviZo.My.MyProject.Forms.MDIParentStart.ChangeChildForm();
+                }
+                ShowAnalysis(frm_biz_ryokin_aggr);
+            }
+        }
+
+        private void ShowAnalysis(global::System.Windows.Forms.Form analysis)
+        {
+            analysis.MdiParent = global::EvviZo.My.MyProject.Forms.MDIParentStart;
+            analysis.WindowState = global::System.Windows.Forms.FormWindowState.Maximized;
+            analysis.Show();
+            analysis.Activate();
         }
 
         private void FormSales_Activated(object sender, global::System.EventArgs e)

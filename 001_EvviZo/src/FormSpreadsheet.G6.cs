@@ -26,6 +26,7 @@ namespace EvviZo
 		public FormSpreadsheet()
 		{
 			InitializeComponent();
+			JoinHandlers();
 		}
 
 		[System.Diagnostics.DebuggerNonUserCode()]
@@ -543,9 +544,9 @@ namespace EvviZo
 			//
 			// catab_daymonthyear
 			//
-			this.catab_daymonthyear.Controls.Add(this.C1DockingTabPage3);
-			this.catab_daymonthyear.Controls.Add(this.C1DockingTabPage2);
 			this.catab_daymonthyear.Controls.Add(this.C1DockingTabPage1);
+			this.catab_daymonthyear.Controls.Add(this.C1DockingTabPage2);
+			this.catab_daymonthyear.Controls.Add(this.C1DockingTabPage3);
 			this.catab_daymonthyear.Controls.Add(this.C1DockingTabPage9);
 			this.catab_daymonthyear.Location = new System.Drawing.Point(12, 50);
 			this.catab_daymonthyear.Name = "catab_daymonthyear";

@@ -30,22 +30,10 @@ namespace EvviZo
 			closeDateButton(sender, e);
 		}
 
-		// .6.Designer.cs:220 (SetCalendar: the calendar's FormClosing)
-		private void O(object sender, FormClosingEventArgs e)
-		{
-			throw new NotSupportedException("FormSpreadsheet.O");
-		}
-
 		// .6.Designer.cs:255 (SetDropDownItems: the item drop-down's FormClosed)
 		private void a(object sender, FormClosedEventArgs e)
 		{
 			throw new NotSupportedException("FormSpreadsheet.a");
-		}
-
-		// .3.Designer.cs:28
-		private void K(bool p0)
-		{
-			throw new NotSupportedException("FormSpreadsheet.K");
 		}
 
 		// .3.Designer.cs:219
@@ -64,73 +52,6 @@ namespace EvviZo
 		private void WJ()
 		{
 			throw new NotSupportedException("FormSpreadsheet.WJ");
-		}
-
-		// .3.Designer.cs:383
-		private void WD()
-		{
-			throw new NotSupportedException("FormSpreadsheet.WD");
-		}
-
-		// .3.Designer.cs:384
-		private void xcl()
-		{
-			throw new NotSupportedException("FormSpreadsheet.xcl");
-		}
-
-		// .3.Designer.cs:387
-		private void xcm()
-		{
-			throw new NotSupportedException("FormSpreadsheet.xcm");
-		}
-
-		// .3.Designer.cs:388
-		private void s(bool p0)
-		{
-			throw new NotSupportedException("FormSpreadsheet.s");
-		}
-
-		// .3.Designer.cs:391
-		private void xcn()
-		{
-			throw new NotSupportedException("FormSpreadsheet.xcn");
-		}
-
-		// .3.Designer.cs:392
-		private void xco()
-		{
-			throw new NotSupportedException("FormSpreadsheet.xco");
-		}
-
-		// .3.Designer.cs:324-357 (one sheet section each)
-		private void rey(int index)
-		{
-			throw new NotSupportedException("FormSpreadsheet.rey");
-		}
-
-		private void rez(int index)
-		{
-			throw new NotSupportedException("FormSpreadsheet.rez");
-		}
-
-		private void rfa(int index)
-		{
-			throw new NotSupportedException("FormSpreadsheet.rfa");
-		}
-
-		private void rfb(int index)
-		{
-			throw new NotSupportedException("FormSpreadsheet.rfb");
-		}
-
-		private void rfc(int index)
-		{
-			throw new NotSupportedException("FormSpreadsheet.rfc");
-		}
-
-		private void rfd(int index)
-		{
-			throw new NotSupportedException("FormSpreadsheet.rfd");
 		}
 
 		// .3.Designer.cs:423,443

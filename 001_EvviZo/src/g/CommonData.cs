@@ -1,11 +1,9 @@
-using System;
-
 namespace g
 {
     /// <summary>
     /// The headings of the elapsed-days sheet of FormSpreadsheet.3.cs (using static g.CommonData): hidden texts of
-    /// the kk table under readable names. PageMax, the rows per page of the by-day sheet, is not in this tree; it
-    /// refuses until written from its callers.
+    /// the kk table under readable names. PageMax: the most rows the by-day sheet shows (FormSpreadsheet.DispDataCountByDay),
+    /// the grid row limit the spreadsheet sets (FormSpreadsheet.2.cs, MaxRowCount).
     /// </summary>
     internal static class CommonData
     {
@@ -49,9 +47,6 @@ namespace g
             return kk.g12ah();
         }
 
-        internal static int PageMax
-        {
-            get { throw new NotSupportedException("g.CommonData.PageMax"); }
-        }
+        internal const int PageMax = 10000;
     }
 }

@@ -28671,9 +28671,10 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747748, 32);
         }
 
+        // The Shift_JIS code page the spreadsheet's export files are written in (FormSpreadsheet.4.cs).
         internal static string CPCODE_SJIS
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 747780, 32); }
+            get { return "shift_jis"; }
         }
 
         internal static string SPREADSHEET_0001
