@@ -3,15 +3,15 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// Helpers the DM screen's date boxes and its surname box call (FormDM.4.cs:331-375). They have no body in this
-	/// tree yet; they refuse until written from their callers.
+	/// Helpers the DM screen's date boxes and its surname box call (FormDM.4.cs:331-375). The surname box's has no
+	/// body in this tree yet; it refuses until written from its callers.
 	/// </summary>
 	internal static class CVer
 	{
 		// FormDM.4.cs:349,375: is the text a valid date; on failure message holds the text shown to the user.
 		internal static bool DatePicker(string text, ref string message)
 		{
-			throw new NotSupportedException("CVer.DatePicker");
+			return global::w.e.a(text, ref message);
 		}
 
 		// FormDM.4.cs:331 (the surname box's MouseClick)

@@ -15,42 +15,7 @@ namespace EvviZo
 		{
 			InitializeComponent();
 			_btn_home.Click += zV;
-		}
-
-		// .7.Designer.cs:40 (oto, _cbx_list_pet_adopt, CheckedChanged)
-		private void EE(object sender, EventArgs e)
-		{
-			throw new NotSupportedException("FormDM.EE");
-		}
-
-		// .7.Designer.cs:57 (Activated)
-		private void t3(object sender, EventArgs e)
-		{
-			throw new NotSupportedException("FormDM.t3");
-		}
-
-		// .7.Designer.cs:59 (Shown)
-		private void tV(object sender, EventArgs e)
-		{
-			throw new NotSupportedException("FormDM.tV");
-		}
-
-		// .7.Designer.cs:103 (Load)
-		private void wyz()
-		{
-			throw new NotSupportedException("FormDM.wyz");
-		}
-
-		// .7.Designer.cs:179 (before FormHiding is raised)
-		private void bn()
-		{
-			throw new NotSupportedException("FormDM.bn");
-		}
-
-		// .7.Designer.cs:711,716
-		private void z(bool p0)
-		{
-			throw new NotSupportedException("FormDM.z");
+			JoinHandlers();
 		}
 
 		// .7.Designer.cs:564 (the query of one DM type)
@@ -328,8 +293,5 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormDM.d");
 		}
-
-		// .5.cs:415: a control the piece names by its short name whose control in FormDM.Designer.cs is not evident.
-		private Control vnn { get { throw new NotSupportedException("FormDM.vnn"); } }
 	}
 }

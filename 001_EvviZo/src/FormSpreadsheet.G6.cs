@@ -27,6 +27,7 @@ namespace EvviZo
 		{
 			InitializeComponent();
 			JoinHandlers();
+			clearFlags();
 		}
 
 		[System.Diagnostics.DebuggerNonUserCode()]

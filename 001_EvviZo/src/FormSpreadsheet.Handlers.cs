@@ -49,7 +49,7 @@ namespace EvviZo
 			// 月別
 			JoinSheetButton(btn_sales_bymonth_total, () => c1tab_bymonth.SelectedTab = c1tabpage_bymonth1);
 			JoinSheetButton(btn_sales_bymonth_bykind, () => c1tab_bymonth.SelectedTab = c1tabpage_bymonth2);
-			dbtn_sales_bymonth_bycategory.Click += (o, e) => { c1tab_bymonth.SelectedTab = c1tabpage_bymonth3; s(true); };
+			dbtn_sales_bymonth_bycategory.Click += (o, e) => { c1tab_bymonth.SelectedTab = c1tabpage_bymonth3; xcm(); s(true); };
 			tbx_date_bymonth.Enter += prcTxbYyyyMm_Enter;
 			btn_sales_bymonth_prevpage.Click += (o, e) => SetMonth(-1);
 			btn_sales_bymonth_nextpage.Click += (o, e) => SetMonth(1);
@@ -202,35 +202,35 @@ namespace EvviZo
 		}
 
 		// setupByDispType (.3.Designer.cs:324-357): the graph of one kind is drawn from the year's sales, which are
-		// read first.
+		// read first (changeTab 2).
 		private void rey(int index)
 		{
-			xco();
+			changeTab(2);
 		}
 
 		private void rez(int index)
 		{
-			xco();
+			changeTab(2);
 		}
 
 		private void rfa(int index)
 		{
-			xco();
+			changeTab(2);
 		}
 
 		private void rfb(int index)
 		{
-			xco();
+			changeTab(2);
 		}
 
 		private void rfc(int index)
 		{
-			xco();
+			changeTab(2);
 		}
 
 		private void rfd(int index)
 		{
-			xco();
+			changeTab(2);
 		}
 
 		// .6.Designer.cs:220 (SetCalendar): when a day is picked in the calendar the sheet is read again.
@@ -252,11 +252,13 @@ namespace EvviZo
 			switch (catab_daymonthyear.SelectedIndex)
 			{
 				case 1:
+					xcm();
 					DateTime month = Conversions.ToDate(tbx_date_bymonth.Text + "/01");
 					begin = month.ToString("yyyy/MM/dd");
 					end = month.AddMonths(1).AddDays(-1).ToString("yyyy/MM/dd");
 					break;
 				case 2:
+					xcn();
 					DateTime first = Conversions.ToDate(tbx_date_byyear_beginmonth.Text + "/01");
 					begin = first.ToString("yyyy/MM/dd");
 					end = first.AddMonths(12).AddDays(-1).ToString("yyyy/MM/dd");
@@ -266,6 +268,7 @@ namespace EvviZo
 					end = c1tab_unpaid_deposit.SelectedIndex == 0 ? tbx_unpaid_daterange.Text : tbx_deposit_daterange.Text;
 					break;
 				default:
+					WD();
 					begin = tbx_date_byday.Text;
 					end = tbx_date_byday.Text;
 					break;

@@ -1,0 +1,128 @@
+using System;
+using System.Collections.Generic;
+using System.Threading;
+using System.Windows.Forms;
+using C1.Win.C1Command;
+using C1.Win.C1FlexGrid;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// Presses a control as the user does (its Click through the control), and keeps what a dialog's Load threw inside
+	// the message loop of ShowDialog (Mono hands it to Application.ThreadException).
+	internal sealed class Press : IDisposable
+	{
+		public readonly List<Exception> InLoop = new List<Exception>();
+		private readonly ThreadExceptionEventHandler handler;
+
+		public Press()
+		{
+			handler = (s, e) => InLoop.Add(e.Exception);
+			Application.ThreadException += handler;
+		}
+
+		public static void Click(object control)
+		{
+			Reflect.Call(control, "OnClick", EventArgs.Empty);
+		}
+
+		public void Dispose()
+		{
+			Application.ThreadException -= handler;
+		}
+	}
+
+	// The DM screen (Home's DM button, mode 11).
+	public class DmTests
+	{
+		private static FormDM Open()
+		{
+			return Reflect.ShowScreen(Reflect.Mode("MODE_DM")).childFormDM;
+		}
+
+		private static T Field<T>(FormDM dm, string name)
+		{
+			return (T)Reflect.Get(dm, name);
+		}
+
+		// Opening: the choice of DM first; coming forward reads the saved lists, whose table name is in w.ac; Home
+		// goes home.
+		[Fact]
+		public void OpensOnTheChoiceOfDmAndGoesHome()
+		{
+			FormDM dm = Open();
+			Reflect.Call(dm, "tJ", dm, EventArgs.Empty);
+			Assert.Equal(0, Field<C1DockingTab>(dm, "_c1tab_main").SelectedIndex);
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(dm, "t3", dm, EventArgs.Empty));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+
+			Press.Click(Field<Button>(dm, "_btn_home"));
+			Assert.Equal(MDIParentStart.MODE_HOME, Reflect.Main().mode_prev);
+		}
+
+		// A new search: the conditions of the DM pressed; the search stops at the customers' table name (w.ac).
+		[Fact]
+		public void NewSearchShowsTheConditionsOfItsDm()
+		{
+			FormDM dm = Open();
+			Press.Click(Field<Button>(dm, "_btn_dm_nomi_new"));
+
+			Assert.Equal(1, Field<C1DockingTab>(dm, "_c1tab_main").SelectedIndex);
+			Assert.Equal(FormDM.DmType.Nomi, Reflect.Get(dm, "otq"));
+			Assert.Equal(2, Field<C1DockingTab>(dm, "_c1tab_dm_search_type").SelectedIndex);
+			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(Field<Button>(dm, "_btn_go_serachlist")));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+
+		// The period of a search ends a month after its first day; the pet states keep 全て in step.
+		[Fact]
+		public void PeriodAndPetStatesFollowTheirButtons()
+		{
+			FormDM dm = Open();
+			Field<TextBox>(dm, "_tbx_fila_begindate").Text = "2027/2/10";
+			Press.Click(Field<Button>(dm, "_btn_fila_endmonth"));
+			Assert.Equal("2027/03/09", Field<TextBox>(dm, "_tbx_fila_enddate").Text);
+
+			Field<CheckBox>(dm, "_cbx_list_pet_all").Checked = true;
+			Assert.True(Field<CheckBox>(dm, "_cbx_list_pet_adopt").Checked);
+			Field<CheckBox>(dm, "_cbx_list_pet_dead").Checked = false;
+			Assert.False(Field<CheckBox>(dm, "_cbx_list_pet_all").Checked);
+		}
+
+		// The vaccines of the first kind chosen in their list are shown beside the button.
+		[Fact]
+		public void VaccinesChosenAreShown()
+		{
+			FormDM dm = Open();
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f =>
+				{
+					C1FlexGrid grid = (C1FlexGrid)Reflect.Get(f, "c1fg");
+					grid.Rows.Count = 2;
+					grid[1, 0] = true;
+					grid[1, 2] = "5種混合";
+					Reflect.Click(f, "bia");
+				};
+				Press.Click(Field<Button>(dm, "_btn_vac_medic_edit"));
+				Assert.IsType<DialogDmVacMedicList>(Assert.Single(closer.Seen));
+			}
+			Assert.Equal("5種混合", Field<Label>(dm, "_lbl_vac_medic").Text);
+		}
+
+		// Print: the DM print setting opens; its saved printer is read under a key from w.ac.
+		[Fact]
+		public void PrintOpensTheDmPrintSetting()
+		{
+			FormDM dm = Open();
+			using (Press press = new Press())
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Press.Click(Field<Button>(dm, "_btn_print_file_db"));
+				Assert.IsType<DialogPrintSettingDm>(Assert.Single(closer.Seen));
+				Assert.IsType<TypeInitializationException>(Assert.Single(press.InLoop));
+			}
+		}
+	}
+}

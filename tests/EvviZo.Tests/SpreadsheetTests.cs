@@ -1,0 +1,115 @@
+using System;
+using System.Windows.Forms;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// The sales spreadsheet (the sales menu's button, mode 8) and the analyses of the sales menu.
+	public class SpreadsheetTests
+	{
+		private static FormSpreadsheet Open()
+		{
+			return Reflect.ShowScreen(Reflect.Mode("MODE_SPREADSHEET")).childFormSpreadSheet;
+		}
+
+		// The page buttons show their pages; 今日 sets the day and reads its sales, whose table name is in w.ac.
+		[Fact]
+		public void PagesAndTheDayFollowTheirButtons()
+		{
+			FormSpreadsheet sheet = Open();
+			Press.Click(sheet.btn_byyear);
+			Assert.Same(sheet.C1DockingTabPage3, sheet.catab_daymonthyear.SelectedTab);
+			Press.Click(sheet.btn_byday);
+
+			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_date_byday_today));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+			Assert.Equal(DateTime.Today.ToString("yyyy/MM/dd"), sheet.tbx_date_byday.Text);
+		}
+
+		// 表示設定: the filter chosen comes back to the sheet, which is then read again (w.ac).
+		[Fact]
+		public void FilterChosenIsKept()
+		{
+			FormSpreadsheet sheet = Open();
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f =>
+				{
+					((CheckBox)Reflect.Get(f, "cbx_disp_excluded")).Checked = true;
+					Reflect.Click(f, "btn_ok_Click");
+				};
+				Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_disp_opt));
+				Assert.IsType<TypeInitializationException>(stop.InnerException);
+				Assert.IsType<DialogSpreadSheetFilter>(Assert.Single(closer.Seen));
+			}
+			Assert.Equal(true, Reflect.Get(sheet, "rbk"));
+			Assert.Equal("", Reflect.Get(sheet, "rbg"));
+		}
+
+		// 飼主番号: the number given comes back to the day's sheet.
+		[Fact]
+		public void CustomerNumberGivenIsKept()
+		{
+			FormSpreadsheet sheet = Open();
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f =>
+				{
+					((TextBox)Reflect.Get(f, "tbx_cust_no")).Text = " 1001 ";
+					Reflect.Click(f, "btn_ok_Click");
+				};
+				Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_sales_byday_chg_cust_no));
+			}
+			Assert.Equal("1001", sheet.tbx_cust_no_byday.Text);
+		}
+
+		// 未収金の登録 stays behind the licence: the refusal is shown and nothing is registered.
+		[Fact]
+		public void UnpaidRegistrationStaysBehindTheLicence()
+		{
+			FormSpreadsheet sheet = Open();
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Press.Click(sheet.btn_unpaid_registDB);
+				Assert.Equal("MessageBoxForm", Assert.Single(closer.Seen).GetType().Name);
+			}
+		}
+
+		// ファイル出力 opens the closing check, whose check of today's sales stops at their table name (w.ac);
+		// cancelled, nothing is written.
+		[Fact]
+		public void FileOutputOpensTheClosingCheck()
+		{
+			FormSpreadsheet sheet = Open();
+			using (Press press = new Press())
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Press.Click(sheet.btn_output_file);
+				Assert.IsType<DialogPck7Closing>(Assert.Single(closer.Seen));
+				Assert.IsType<TypeInitializationException>(Assert.Single(press.InLoop));
+			}
+		}
+
+		// 印刷: the spreadsheet's print setting reads its defaults from w.ac.
+		[Fact]
+		public void PrintReachesThePrintSetting()
+		{
+			FormSpreadsheet sheet = Open();
+			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_print));
+			Assert.Contains("DialogPrintSettingSpreadSheet", stop.InnerException.Message);
+		}
+
+		// The sales menu's repeat-visit and fee-item analyses stay behind the data-analysis password, whose
+		// setting is read from w.ac.
+		[Theory]
+		[InlineData("btn_biz_repeat")]
+		[InlineData("btn_biz_ryokin_no_aggr")]
+		public void AnalysesStayBehindTheirPassword(string button)
+		{
+			FormSales menu = Reflect.ShowScreen(Reflect.Mode("MODE_SALES")).childFormSales;
+			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(Reflect.Get(menu, button)));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+	}
+}
