@@ -565,7 +565,7 @@ namespace EvviZo
 			}
 		}
 
-		// 登録: the list replaces the one saved under the DM's type (DM 1-5 with the title and comment given).
+		// 登録: the list replaces the one saved under the DM's type (DM 1-5 under the title given).
 		private void RegistList(DmType type)
 		{
 			using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_DM + " WHERE SETNAMECD = " + (int)type, ac.Q))

@@ -2,7 +2,6 @@ using System;
 using System.Collections.Generic;
 using System.Data;
 using System.Drawing;
-using System.IO;
 using System.Windows.Forms;
 using C1.Win.C1FlexGrid;
 using Microsoft.VisualBasic;
