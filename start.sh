@@ -36,7 +36,8 @@ for port in ${SERIAL_PORTS:-COM1 COM2 COM3 COM4 COM5}; do
   done
 done
 case "${1:-evvizo}" in
-  evvizo)   cd "$root/001_EvviZo/src/bin/$conf/net48" && exec mono EvviZo.exe ;;
+  # ValdaVik's build holds both programs side by side, as they are installed (Home's 初期設定 starts ValdaVik.exe beside EvviZo.exe).
+  evvizo)   cd "$root/002_ValdaVik/src/bin/$conf/net48" && exec mono EvviZo.exe ;;
   valdavik) cd "$root/002_ValdaVik/src/bin/$conf/net48" && exec mono ValdaVik.exe ;;
   *) echo "usage: $0 evvizo|valdavik" >&2; exit 2 ;;
 esac

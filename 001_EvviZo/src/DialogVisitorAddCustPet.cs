@@ -222,16 +222,43 @@ namespace EvviZo
             }
         }
 
+        //次の空き番号
         private void btn_nextnumber_Click(object sender, EventArgs e)
         {
+            tbx_customer_no.Text = global::w.dll_GetNextCustNo.get_next_cust_no_to_able().PadLeft(w.GetCustNoDigit(), '0');
         }
 
+        //指定の番号から空いている番号を並べる
         private void btn_rangesave_Click(object sender, EventArgs e)
         {
+            long start;
+            ListBlankCustNo(long.TryParse(Strings.StrConv(tbx_blank_no_start.Text.Trim(), VbStrConv.Narrow, 0), out start) ? start : 1);
         }
 
+        //並べた番号の続きから探す
         private void btn_searchagain_Click(object sender, EventArgs e)
         {
+            long last = 0;
+            if (lbx_blank_customer_no.Items.Count > 0)
+            {
+                long.TryParse(Conversions.ToString(lbx_blank_customer_no.Items[lbx_blank_customer_no.Items.Count - 1]), out last);
+            }
+            ListBlankCustNo(last + 1);
+        }
+
+        //使われていない飼主番号を20件まで
+        private void ListBlankCustNo(long start)
+        {
+            lbx_blank_customer_no.Items.Clear();
+            int digit = w.GetCustNoDigit();
+            for (long no = Math.Max(start, 1); lbx_blank_customer_no.Items.Count < 20 && no.ToString().Length <= digit; no++)
+            {
+                string custNo = no.ToString().PadLeft(digit, '0');
+                if (!global::w.e.ExistsCustNo(custNo))
+                {
+                    lbx_blank_customer_no.Items.Add(custNo);
+                }
+            }
         }
 
 
@@ -266,9 +293,45 @@ namespace EvviZo
         {
         }
 
+        //新規なら番号と姓名、既存なら番号で見つけた飼主と、名前の入ったペットを呼び出し元へ返す
         private void btn_ok_Click(object sender, EventArgs e)
         {
-
+            pet_name_list = new List<string>();
+            TextBox[] pets = { tbx_pet1, tbx_pet2, tbx_pet3, tbx_pet4, tbx_pet5 };
+            for (int i = 0; i < updown_pet_count.Value; i++)
+            {
+                if (g.IsMatch(pets[i].Text))
+                {
+                    pet_name_list.Add(pets[i].Text.Trim());
+                }
+            }
+            if (GuardarHanndle)
+            {
+                cust_no = tbx_customer_no.Text.Trim();
+                cust_name_family = tbx_custname_family.Text.Trim();
+                cust_name_first = tbx_custname_first.Text.Trim();
+                lbl_warn_cust_no_digit.Visible = !Information.IsNumeric(cust_no);
+                if (lbl_warn_cust_no_digit.Visible || cust_name_family == "")
+                {
+                    return;
+                }
+            }
+            else
+            {
+                cust_no = tbx_cust_no_input.Text.Trim();
+                if (customer_id == "")
+                {
+                    lbl_warn_cust_no_notexist.Visible = true;
+                    return;
+                }
+            }
+            if (pet_name_list.Count == 0)
+            {
+                tbx_pet1.Focus();
+                return;
+            }
+            DialogResult = System.Windows.Forms.DialogResult.OK;
+            Close();
         }
 
     }

@@ -141,6 +141,80 @@ namespace EvviZo
             show_range();
             lbl_aggr_range.Text = tbx_beginmonth.Text + " ～ " + lbl_endmonth.Text;
             clear_result();
+            DateTime begin = Conversions.ToDate(tbx_beginmonth.Text);
+            begin = new DateTime(begin.Year, begin.Month, 1);
+            int months = (int)updown_rangemonth.Value;
+            // Each fee item's count (its quantity, or its lines) and amount for every month of the range.
+            string sql = "SELECT D.RYOKIN_NO, D.RYOKIN_NAME, S.SLIP_DATE, " + (rbtn_by_item_num.Checked ? "D.QUANTITY" : "1") + " AS CNT, D.AMOUNT"
+                + " FROM " + global::w.ac.TBL_SALES_DETAIL + " D JOIN " + global::w.ac.TBL_SALES + " S ON (S.SALES_ID = D.SALES_ID)"
+                + " WHERE S.SLIP_DATE >= @beginday AND S.SLIP_DATE < @endday" + (cbbx_category.Text != "" ? " AND D.RYOKIN_CATEGORY = @category" : "")
+                + " ORDER BY D.RYOKIN_NO";
+            DataTable sales = new DataTable();
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            {
+                adapter.SelectCommand.Parameters.AddWithValue("@beginday", begin.ToString("yyyy/MM/dd"));
+                adapter.SelectCommand.Parameters.AddWithValue("@endday", begin.AddMonths(months).ToString("yyyy/MM/dd"));
+                adapter.SelectCommand.Parameters.AddWithValue("@category", cbbx_category.Text);
+                adapter.Fill(sales);
+            }
+            // One row per fee item: its number and name, a count and an amount for each month, then their totals;
+            // the footer row sums every column.
+            aggrListTable.Columns.Add("RYOKIN_NO", typeof(string));
+            aggrListTable.Columns.Add("RYOKIN_NAME", typeof(string));
+            for (int m = 0; m <= months; m++)
+            {
+                string month = m < months ? begin.AddMonths(m).ToString((string)global::g.kk.abna()) : "";
+                aggrListTable.Columns.Add(month + "#" + m + "CNT", typeof(decimal)).DefaultValue = 0m;
+                aggrListTable.Columns.Add(month + "#" + m + "AMOUNT", typeof(decimal)).DefaultValue = 0m;
+            }
+            Dictionary<string, DataRow> items = new Dictionary<string, DataRow>();
+            foreach (DataRow sale in sales.Rows)
+            {
+                string no = Conversions.ToString(sale["RYOKIN_NO"]);
+                DataRow item;
+                if (!items.TryGetValue(no, out item))
+                {
+                    item = aggrListTable.Rows.Add(no, Conversions.ToString(sale["RYOKIN_NAME"]));
+                    items.Add(no, item);
+                }
+                DateTime day = Conversions.ToDate(sale["SLIP_DATE"]);
+                int col = 2 + 2 * ((day.Year - begin.Year) * 12 + day.Month - begin.Month);
+                foreach (int c in new int[] { col, 2 + 2 * months })
+                {
+                    item[c] = Conversions.ToDecimal(item[c]) + Conversions.ToDecimal(sale["CNT"]);
+                    item[c + 1] = Conversions.ToDecimal(item[c + 1]) + Conversions.ToDecimal(sale["AMOUNT"]);
+                }
+            }
+            aggrFooterTable = aggrListTable.Clone();
+            DataRow total = aggrFooterTable.Rows.Add("", "");
+            foreach (DataRow item in aggrListTable.Rows)
+            {
+                for (int c = 2; c < aggrListTable.Columns.Count; c++)
+                {
+                    total[c] = Conversions.ToDecimal(total[c]) + Conversions.ToDecimal(item[c]);
+                }
+            }
+            show_table(c1fg_aggr_list, aggrListTable, true);
+            show_table(c1fg_aggr_footer, aggrFooterTable, false);
+        }
+
+        // A table into a grid, with a header row of its column names when asked.
+        private static void show_table(C1FlexGrid grid, DataTable table, bool header)
+        {
+            int top = header ? 1 : 0;
+            grid.Cols.Count = table.Columns.Count;
+            grid.Rows.Count = top + table.Rows.Count;
+            for (int c = 0; c < table.Columns.Count; c++)
+            {
+                if (header)
+                {
+                    grid[0, c] = table.Columns[c].ColumnName;
+                }
+                for (int r = 0; r < table.Rows.Count; r++)
+                {
+                    grid[top + r, c] = table.Rows[r][c];
+                }
+            }
         }
 
         // The footer follows the list when it scrolls sideways or a column is resized.

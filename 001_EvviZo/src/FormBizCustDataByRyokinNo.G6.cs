@@ -181,6 +181,7 @@ namespace EvviZo
             return true;
         }
 
+        // The pets (or their owners) with a sale of the fee item in the date range.
         private void btn_pickup_Click(object sender, EventArgs e)
         {
             if (!check_condition())
@@ -188,6 +189,32 @@ namespace EvviZo
                 return;
             }
             clear_result();
+            string sql = "SELECT DISTINCT C.customer_no, C.name_family, C.name_first"
+                + (rbtn_by_pet.Checked ? ", P.PETID, P.PETNAME, P.KIND" : "")
+                + " FROM " + global::w.ac.TBL_SALES_DETAIL + " D JOIN " + global::w.ac.TBL_SALES + " S ON (S.SALES_ID = D.SALES_ID)"
+                + " JOIN " + global::w.ac.TBL_PETDATA + " P ON (S.PET_ID = P.PETID) JOIN " + global::w.ac.TBL_CUSTDATA + " C ON (C.customer_id = P.customer_id)"
+                + " WHERE D.RYOKIN_NO = @ryokin_no AND S.SLIP_DATE >= @beginday AND S.SLIP_DATE <= @endday ORDER BY C.customer_no";
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            {
+                adapter.SelectCommand.Parameters.AddWithValue("@ryokin_no", tbx_ryokin_no.Text.Trim());
+                adapter.SelectCommand.Parameters.AddWithValue("@beginday", tbx_begindate.Text);
+                adapter.SelectCommand.Parameters.AddWithValue("@endday", tbx_enddate.Text + " 23:59:59");
+                adapter.Fill(dt);
+            }
+            c1fg_result.Cols.Count = c1fg_result.Cols.Fixed + dt.Columns.Count;
+            for (int c = 0; c < dt.Columns.Count; c++)
+            {
+                c1fg_result[0, c1fg_result.Cols.Fixed + c] = dt.Columns[c].ColumnName;
+            }
+            c1fg_result.Rows.Count = c1fg_result.Rows.Fixed + dt.Rows.Count;
+            for (int r = 0; r < dt.Rows.Count; r++)
+            {
+                for (int c = 0; c < dt.Columns.Count; c++)
+                {
+                    c1fg_result[c1fg_result.Rows.Fixed + r, c1fg_result.Cols.Fixed + c] = dt.Rows[r][c];
+                }
+            }
+            lbl_count.Text = Conversions.ToString(dt.Rows.Count);
         }
 
         private void btn_output_csv_Click(object sender, EventArgs e)

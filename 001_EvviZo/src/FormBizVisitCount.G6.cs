@@ -208,7 +208,7 @@ namespace EvviZo
             System.Text.StringBuilder text = new System.Text.StringBuilder();
             foreach (DataRow row in result_table().Rows)
             {
-                text.AppendLine(string.Join("\t", Array.ConvertAll(row.ItemArray, Conversions.ToString)));
+                text.AppendLine(string.Join("\t", Array.ConvertAll(row.ItemArray, Convert.ToString)));
             }
             if (text.Length > 0)
             {

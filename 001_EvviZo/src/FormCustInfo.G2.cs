@@ -136,7 +136,7 @@ namespace EvviZo
 		private FormHidingEventHandler nrb;
 
 		// Registry key of this screen's settings (under ac.REG_PATH).
-		private string nrc = Conversions.ToString(global::w.ac.REG_PATH);
+		private string nrc => Conversions.ToString(global::w.ac.REG_PATH);
 
 		// Master data of the spec list, the buttons hosted in grid cells, the spec and sales rows.
 		private DataTable nre = new DataTable();
@@ -2964,10 +2964,14 @@ namespace EvviZo
 			nuc(sender, e);
 		}
 
+		// 入院・ホテル: the pet's stay is registered on the reception screen, which then shows it.
 		private void HospButton_Click(object sender, EventArgs e)
 		{
 			global::a.ab.Forms.MDIParentStart.m_karte_no = nqu.aao;
-			nub(sender, e);
+			if (global::a.ab.Forms.MDIParentStart.childFormReceptionEpark.AddHospHotel(nqu.PetId))
+			{
+				nub(sender, e);
+			}
 		}
 
 		private void PointButton_Click(object sender, EventArgs e)

@@ -76,6 +76,7 @@ namespace EvviZo
 			C1DockingTabPage1 = new C1.Win.C1Command.C1DockingTabPage();
 			C1DockingTabPage2 = new C1.Win.C1Command.C1DockingTabPage();
 			c1fg_visitor_epark = new C1.Win.C1FlexGrid.C1FlexGrid();
+			c1fg_visitor = new C1.Win.C1FlexGrid.C1FlexGrid();
 			c1fg_hosp = new C1.Win.C1FlexGrid.C1FlexGrid();
 			cbx_contain_discharge = new System.Windows.Forms.CheckBox();
 			btn_reload_visitor = new System.Windows.Forms.Button();
@@ -100,6 +101,7 @@ namespace EvviZo
 			((System.ComponentModel.ISupportInitialize)c1tab_reception).BeginInit();
 			c1tab_reception.SuspendLayout();
 			((System.ComponentModel.ISupportInitialize)c1fg_visitor_epark).BeginInit();
+			((System.ComponentModel.ISupportInitialize)c1fg_visitor).BeginInit();
 			((System.ComponentModel.ISupportInitialize)c1fg_hosp).BeginInit();
 			Panel2.SuspendLayout();
 			SuspendLayout();
@@ -222,6 +224,7 @@ namespace EvviZo
 			//C1DockingTabPage1
 			//
 			C1DockingTabPage1.Controls.Add(c1fg_visitor_epark);
+			C1DockingTabPage1.Controls.Add(c1fg_visitor);
 			C1DockingTabPage1.Image = (System.Drawing.Image)_resources.GetObject("C1DockingTabPage1.Image");
 			C1DockingTabPage1.Location = new System.Drawing.Point(1, 1);
 			C1DockingTabPage1.Name = "C1DockingTabPage1";
@@ -242,6 +245,18 @@ namespace EvviZo
 			c1fg_visitor_epark.Size = new System.Drawing.Size(2032, 743);
 			c1fg_visitor_epark.StyleInfo = _resources.GetString("c1fg_visitor_epark.StyleInfo");
 			c1fg_visitor_epark.TabIndex = 1;
+			//
+			//c1fg_visitor
+			//
+			c1fg_visitor.ColumnInfo = null;
+			c1fg_visitor.Dock = System.Windows.Forms.DockStyle.Fill;
+			c1fg_visitor.KeyActionEnter = C1.Win.C1FlexGrid.KeyActionEnum.None;
+			c1fg_visitor.Location = new System.Drawing.Point(0, 0);
+			c1fg_visitor.Name = "c1fg_visitor";
+			c1fg_visitor.Rows.DefaultSize = 28;
+			c1fg_visitor.ShowCellLabels = true;
+			c1fg_visitor.Size = new System.Drawing.Size(2032, 743);
+			c1fg_visitor.TabIndex = 0;
 			//
 			//C1DockingTabPage2
 			//
@@ -548,6 +563,7 @@ namespace EvviZo
 			((System.ComponentModel.ISupportInitialize)c1tab_reception).EndInit();
 			c1tab_reception.ResumeLayout(false);
 			((System.ComponentModel.ISupportInitialize)c1fg_visitor_epark).EndInit();
+			((System.ComponentModel.ISupportInitialize)c1fg_visitor).EndInit();
 			((System.ComponentModel.ISupportInitialize)c1fg_hosp).EndInit();
 			Panel2.ResumeLayout(false);
 			Panel2.PerformLayout();

@@ -83,14 +83,16 @@ namespace EvviZo
 		//**来院一覧再描画
 		private void RedrawVisitorList()
 		{
-			FillGrid(c1fg_visitor, m_vTblVisitorList, m_oHostedButtonControlListVisitorList);
+			FillGrid(c1fg_visitor, m_vTblVisitorList, m_oHostedButtonControlListVisitorList, (string)global::g.kk.agna(), btn_visitor_action_Click);
+			AddReceptionPlusRow(c1fg_visitor, m_oHostedButtonControlListVisitorList);
 			SetVisitorRepresentCellColor(c1fg_visitor);
 			lbl_visitor_count.Text = m_vTblVisitorList.Rows.Count.ToString();
 		}
 
 		private void RedrawVisitorListEpark()
 		{
-			FillGrid(c1fg_visitor_epark, m_vTblVisitorList, m_oHostedButtonControlListVisitorListEpark);
+			FillGrid(c1fg_visitor_epark, m_vTblVisitorList, m_oHostedButtonControlListVisitorListEpark, (string)global::g.kk.agna(), btn_visitor_action_Epark_Click);
+			AddReceptionPlusRow(c1fg_visitor_epark, m_oHostedButtonControlListVisitorListEpark);
 			SetRepresentCellColor(c1fg_visitor_epark);
 			lbl_visitor_count.Text = m_vTblVisitorList.Rows.Count.ToString();
 		}
@@ -99,11 +101,12 @@ namespace EvviZo
 		private void DispHospList_Sub()
 		{
 			DataTable table = cbx_contain_discharge.Checked ? m_vTblHospList : m_vTblHospListFilter;
-			FillGrid(c1fg_hosp, table, m_oHostedButtonControlListHospList);
+			FillGrid(c1fg_hosp, table, m_oHostedButtonControlListHospList, (string)global::g.kk.agmw(), btn_hosp_action_Click);
 		}
 
-		// One grid row for each table row, one named column for each table column.
-		private static void FillGrid(C1.Win.C1FlexGrid.C1FlexGrid grid, DataTable table, System.Collections.ArrayList hosted)
+		// One grid row for each table row, one named column for each table column; where the table has the
+		// row's id, a last column holds the row's button (Tag = the id) that opens the row's actions.
+		private static void FillGrid(C1.Win.C1FlexGrid.C1FlexGrid grid, DataTable table, System.Collections.ArrayList hosted, string idColumn, EventHandler action)
 		{
 			foreach (HostedButtonControl el in hosted) {
 				el.DisposeButton();
@@ -113,7 +116,8 @@ namespace EvviZo
 				grid.Rows.Count = grid.Rows.Fixed;
 				return;
 			}
-			grid.Cols.Count = grid.Cols.Fixed + table.Columns.Count;
+			bool buttons = table.Columns.Contains(idColumn);
+			grid.Cols.Count = grid.Cols.Fixed + table.Columns.Count + 1;
 			for (int c = 0; c < table.Columns.Count; c++) {
 				grid.Cols[grid.Cols.Fixed + c].Name = table.Columns[c].ColumnName;
 			}
@@ -122,7 +126,24 @@ namespace EvviZo
 				for (int c = 0; c < table.Columns.Count; c++) {
 					grid[grid.Rows.Fixed + r, grid.Cols.Fixed + c] = table.Rows[r][c];
 				}
+				if (buttons) {
+					System.Windows.Forms.Button btn = new System.Windows.Forms.Button();
+					btn.Text = "▼";
+					btn.Tag = table.Rows[r][idColumn];
+					btn.Click += action;
+					hosted.Add(new HostedButtonControl(grid, btn, grid.Rows.Fixed + r, grid.Cols.Count - 1));
+				}
 			}
+		}
+
+		// The row after the last visitor holds the reception-plus button.
+		private void AddReceptionPlusRow(C1.Win.C1FlexGrid.C1FlexGrid grid, System.Collections.ArrayList hosted)
+		{
+			grid.Rows.Count = grid.Rows.Count + 1;
+			System.Windows.Forms.Button btn = new System.Windows.Forms.Button();
+			btn.Text = "受付＋";
+			btn.Click += btn_reception_plus_Click;
+			hosted.Add(new HostedButtonControl(grid, btn, grid.Rows.Count - 1, grid.Cols.Count - 1));
 		}
 
 		// A telephone number already among today's visitors (hyphens ignored).
@@ -277,6 +298,148 @@ namespace EvviZo
 			FormCalendar dlg = new FormCalendar(btn_visitor_date.PointToScreen(new System.Drawing.Point(0, btn_visitor_date.Height)), ref TextBox1);
 			dlg.FormClosed += FormCalendar_FormClosed;
 			dlg.Show(this);
+		}
+		#endregion
+	
+
+		#region 行のボタン
+		// 受付＋: a reservation of today is received in the dialog itself; a new customer with pets, or new pets of
+		// a registered customer, are registered and received here.
+		private void btn_reception_plus_Click(object sender, System.EventArgs e)
+		{
+			DialogVisitorAdd dlg = new DialogVisitorAdd(m_vTblVisitorList_AddButton);
+			dlg.ShowDialog(this);
+			switch (dlg.select_btn) {
+				case DialogVisitorAdd.SelectBtn.CustAndPet:
+					AddVisitorNewCustomer();
+					break;
+				case DialogVisitorAdd.SelectBtn.Pet:
+					AddVisitorExistingCustomer();
+					break;
+				case DialogVisitorAdd.SelectBtn.Btn:
+					DispVisitorList();
+					break;
+				case DialogVisitorAdd.SelectBtn.Search:
+					btn_search_lefttab_Click(sender, e);
+					break;
+				case DialogVisitorAdd.SelectBtn.Reserve:
+					btn_reserve_lefttab_Click(sender, e);
+					break;
+			}
+		}
+
+		private void btn_visitor_action_Click(object sender, System.EventArgs e)
+		{
+			ShowVisitorAction((System.Windows.Forms.Button)sender, false);
+		}
+
+		private void btn_visitor_action_Epark_Click(object sender, System.EventArgs e)
+		{
+			ShowVisitorAction((System.Windows.Forms.Button)sender, true);
+		}
+
+		// The visitor's actions as its status allows them, below the row's button.
+		private void ShowVisitorAction(System.Windows.Forms.Button btn, bool epark)
+		{
+			int visitor_id = Conversions.ToInteger(btn.Tag);
+			VisitorStatus status = GetVisitorStatusById(visitor_id);
+			System.Drawing.Point pos = btn.PointToScreen(new System.Drawing.Point(0, btn.Height));
+			DialogVisitorActionButton dlg = new DialogVisitorActionButton(pos, visitor_id, status, true, btn, global::w.e.xet(), false);
+			dlg.ShowDialog(this);
+			switch (dlg.select_action) {
+				case DialogVisitorActionButton.SelectAction.UnderExam:
+					OpenConsultHistory(visitor_id);
+					return;
+				case DialogVisitorActionButton.SelectAction.Hospitalization:
+					if (epark) {
+						AddHospFromVisitorEpark(visitor_id);
+					} else {
+						AddHospFromVisitor(visitor_id);
+					}
+					return;
+				case DialogVisitorActionButton.SelectAction.EditStatus:
+					DialogVisitorStatusEdit statusDlg = new DialogVisitorStatusEdit(pos, visitor_id, status, btn);
+					if (epark) {
+						statusDlg.FormClosing += DialogVisitorStatusEditEpark_FormClosing;
+					} else {
+						statusDlg.FormClosing += DialogVisitorStatusEdit_FormClosing;
+					}
+					statusDlg.ShowDialog(this);
+					return;
+				case DialogVisitorActionButton.SelectAction.Skip:
+					ChangeVisitorStatusById(visitor_id, VisitorStatus.Skip);
+					break;
+				case DialogVisitorActionButton.SelectAction.Waiting:
+					ChangeVisitorStatusById(visitor_id, VisitorStatus.Waiting);
+					break;
+				case DialogVisitorActionButton.SelectAction.EndExam:
+					ChangeVisitorStatusById(visitor_id, VisitorStatus.EndExam);
+					break;
+				case DialogVisitorActionButton.SelectAction.Out:
+					ChangeVisitorStatusById(visitor_id, VisitorStatus.Out);
+					break;
+				case DialogVisitorActionButton.SelectAction.EndExamAndAccount:
+					ChangeVisitorStatusById(visitor_id, VisitorStatus.EndExam);
+					OpenAccount(visitor_id);
+					return;
+				case DialogVisitorActionButton.SelectAction.Account:
+					OpenAccount(visitor_id);
+					return;
+				default:
+					return;
+			}
+			DispVisitorList();
+		}
+
+		// The visitor's spec on the account screen.
+		private void OpenAccount(int visitor_id)
+		{
+			global::a.ab.Forms.MDIParentStart.visitor_id_selected = visitor_id;
+			global::a.ab.Forms.MDIParentStart.spec_id_selected = GetSpecId(visitor_id);
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
+			FormHidingEventRaise(this, null);
+		}
+
+		// The stay's actions: its medical record, account, visit, discharge or edit.
+		private void btn_hosp_action_Click(object sender, System.EventArgs e)
+		{
+			System.Windows.Forms.Button btn = (System.Windows.Forms.Button)sender;
+			int hosp_id = Conversions.ToInteger(btn.Tag);
+			DataRow[] rows = m_vTblHospList.Select(((string)global::g.kk.agmx()) + Conversions.ToString(hosp_id));
+			if (rows.Length == 0) {
+				return;
+			}
+			DataRow row = rows[0];
+			string karte_no = Conversions.ToString(row[(string)global::g.kk.yhm()]);
+			bool discharged = Conversions.ToBoolean(row[(string)global::g.kk.agql()]);
+			bool visited = IsVisitedToday(Conversions.ToString(row[(string)global::g.kk.yha()]));
+			DialogHospActionButton dlg = new DialogHospActionButton(btn.PointToScreen(new System.Drawing.Point(0, btn.Height)), hosp_id, discharged, visited, global::w.e.xet());
+			dlg.ShowDialog(this);
+			switch (dlg.select_action) {
+				case DialogHospActionButton.SelectAction.ConsultHistory:
+					ShowMedicalRecordFromHosp(hosp_id);
+					break;
+				case DialogHospActionButton.SelectAction.Account:
+					global::a.ab.Forms.MDIParentStart.visitor_id_selected = -1;
+					global::a.ab.Forms.MDIParentStart.spec_id_selected = -1;
+					global::a.ab.Forms.MDIParentStart.m_karte_no = karte_no;
+					global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
+					FormHidingEventRaise(this, null);
+					break;
+				case DialogHospActionButton.SelectAction.Visit:
+					if (AddVisitorFromHosp(hosp_id)) {
+						DispHospList();
+					}
+					break;
+				case DialogHospActionButton.SelectAction.Discharge:
+					if (Discharge(karte_no)) {
+						DispHospList();
+					}
+					break;
+				case DialogHospActionButton.SelectAction.Edit:
+					EditHosp(hosp_id);
+					break;
+			}
 		}
 		#endregion
 	}

@@ -265,9 +265,32 @@ namespace EvviZo
 		private void MDIParentStart_Shown(object sender, EventArgs e)
 		{
 			_isShown = true;
+			CreateChildForms();
 			mode = MODE_HOME;
 			ChangeChildForm();
 			_isStarted = true;
+		}
+
+		/// <summary>
+		/// 子画面をすべて作る。他の画面は、まだ表示していない子画面 (顧客管理、会計など) も読み書きする。
+		/// </summary>
+		private void CreateChildForms()
+		{
+			FormHelpers.SetHome(this, new FormHome());
+			FormHelpers.SetCustInfo(this, new FormCustInfo());
+			FormHelpers.SetSearch(this, new FormSearch());
+			childFormReceptionEpark = new FormReceptionEpark();
+			FormHelpers.SetConsultHistory(this, new FormConsultHistory());
+			FormHelpers.SetReserve(this, new FormReserve());
+			FormHelpers.SetAccount(this, new FormAccount());
+			FormHelpers.SetSales(this, new FormSales());
+			FormHelpers.SetSpreadsheet(this, new FormSpreadsheet());
+			FormHelpers.SetInsRezept(this, new FormInsRezept());
+			FormHelpers.SetDM(this, new FormDM());
+			FormHelpers.SetSpecList(this, new FormSpecList());
+			FormHelpers.SetBizVisitCount(this, new FormBizVisitCount());
+			FormHelpers.SetBizCustDataByRyokinNo(this, new FormBizCustDataByRyokinNo());
+			FormHelpers.SetBizByMonth(this, new FormBizByMonth());
 		}
 
 		private void SetSplashProgress(int step)

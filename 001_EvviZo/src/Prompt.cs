@@ -1,10 +1,8 @@
-using System;
-
 namespace EvviZo
 {
 	/// <summary>
-	/// The date formats FormCustInfo___.cs writes into a sales row's spec text, named by their pattern. The one with
-	/// separators (PROMPT_YYYY_MM_DD) names no separator; it refuses until written from its callers.
+	/// The date formats FormCustInfo___.cs writes into a sales row's spec text, named by their pattern; the one with
+	/// separators uses the date separator of the program's other dates.
 	/// </summary>
 	internal static class Prompt
 	{
@@ -12,6 +10,6 @@ namespace EvviZo
 		internal const string PROMPT_YYMMDD = "yyMMdd";
 		internal const string PROMPT_YYYYMM = "yyyyMM";
 
-		internal static string PROMPT_YYYY_MM_DD { get { throw new NotSupportedException("Prompt.PROMPT_YYYY_MM_DD"); } }
+		internal const string PROMPT_YYYY_MM_DD = "yyyy/MM/dd";
 	}
 }

@@ -3,19 +3,21 @@ using System;
 namespace w
 {
 	/// <summary>
-	/// The readable table of the column names, SQL conditions, formats, coupon texts and captions that w/e.2.cs (the customer display and the
-	/// reminder/coupon texts) reads. Their text is not in this tree; they refuse until written from their callers.
+	/// The column names, SQL conditions, formats, coupon texts and captions that w/e.2.cs (the customer display and the
+	/// reminder/coupon texts) reads: the pet's key condition, the due-date column of the vaccine, filaria and flea rows,
+	/// the vaccine kinds (A, B and rabies) and the display's second line. The members with generated names are hidden
+	/// text; they refuse.
 	/// </summary>
 	internal static class Res_Common
 	{
-		internal static string B2 { get { throw new NotSupportedException("Res_Common.B2"); } }
-		internal static string E5 { get { throw new NotSupportedException("Res_Common.E5"); } }
-		internal static string F5 { get { throw new NotSupportedException("Res_Common.F5"); } }
-		internal static string VFD2ndVal { get { throw new NotSupportedException("Res_Common.VFD2ndVal"); } }
-		internal static string VISITORKEY { get { throw new NotSupportedException("Res_Common.VISITORKEY"); } }
-		internal static string WHEREBAEKRANGA { get { throw new NotSupportedException("Res_Common.WHEREBAEKRANGA"); } }
-		internal static string WHEREBAEKRANGB { get { throw new NotSupportedException("Res_Common.WHEREBAEKRANGB"); } }
-		internal static string WHEREBSEGSAA { get { throw new NotSupportedException("Res_Common.WHEREBSEGSAA"); } }
+		internal const string B2 = "CHDT";
+		internal const string E5 = "CHDT";
+		internal const string F5 = "CHDT";
+		internal const string VFD2ndVal = "ありがとうございました";
+		internal const string VISITORKEY = " WHERE PET_ID = ";
+		internal const string WHEREBAEKRANGA = "VACCINE_KIND = 'A'";
+		internal const string WHEREBAEKRANGB = "VACCINE_KIND = 'B'";
+		internal const string WHEREBSEGSAA = "IS_RABIES = ";
 		internal static string 기이한문자 { get { throw new NotSupportedException("Res_Common.기이한문자"); } }
 		internal static string 대문자분리문자 { get { throw new NotSupportedException("Res_Common.대문자분리문자"); } }
 		internal static string 레지스트리경로 { get { throw new NotSupportedException("Res_Common.레지스트리경로"); } }

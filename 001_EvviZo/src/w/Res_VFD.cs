@@ -1,13 +1,10 @@
-using System;
-
 namespace w
 {
 	/// <summary>
-	/// The readable table of the customer display text that w/e.2.cs (the customer display and the
-	/// reminder/coupon texts) reads. Their text is not in this tree; they refuse until written from their callers.
+	/// The customer display text that w/e.2.cs shows when the display program ends with "not supported".
 	/// </summary>
 	internal static class Res_VFD
 	{
-		internal static string MSG1 { get { throw new NotSupportedException("Res_VFD.MSG1"); } }
+		internal const string MSG1 = "お使いのカスタマーディスプレイはこの表示に対応していません。";
 	}
 }

@@ -1,0 +1,175 @@
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.Data;
+using System.Linq;
+using System.Threading;
+using System.Windows.Forms;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// The reception screen's rows: the reception-plus row registers customers and pets, each visitor's and each
+	// stay's button opens its actions. The lists come from w.ac's tables (hidden), so a test lays one visitor or
+	// stay into the screen's table as the list would hold it; all hidden column names read the same here.
+	public class ReceptionTests
+	{
+		private static FormReceptionEpark Screen()
+		{
+			return Reflect.ShowScreen(Reflect.Mode("MODE_RECEPTION")).childFormReceptionEpark;
+		}
+
+		// One row of today's visitors (or stays) as wide as the screen's list: visitor id, karte number and status
+		// 0 (waiting) all in the one hidden-named column.
+		private static DataTable OneRow()
+		{
+			DataTable table = new DataTable();
+			table.Columns.Add((string)global::g.kk.agna(), typeof(int));
+			for (int c = 1; c < 18; c++)
+			{
+				table.Columns.Add("c" + c);
+			}
+			table.Rows.Add(0);
+			return table;
+		}
+
+		private static Button RowButton(FormReceptionEpark screen, string list, int index)
+		{
+			ArrayList hosted = (ArrayList)Reflect.Get(screen, list);
+			return (Button)((FormReceptionEpark.HostedButtonControl)hosted[index]).control;
+		}
+
+		private static Button VisitorButton(FormReceptionEpark screen, bool epark, int index)
+		{
+			Reflect.Set(screen, "m_vTblVisitorList_All", OneRow());
+			Reflect.Set(screen, "m_vTblVisitorList", OneRow());
+			Reflect.Call(screen, epark ? "RedrawVisitorListEpark" : "RedrawVisitorList");
+			return RowButton(screen, epark ? "m_oHostedButtonControlListVisitorListEpark" : "m_oHostedButtonControlListVisitorList", index);
+		}
+
+		// What the screens' handlers leave to the message loop (the program's exception dialog; under Mono
+		// without a handler the program would end).
+		private static List<Exception> LoopErrors(Action run)
+		{
+			List<Exception> errors = new List<Exception>();
+			ThreadExceptionEventHandler handler = (s, e) => errors.Add(e.Exception);
+			Application.ThreadException += handler;
+			try
+			{
+				run();
+			}
+			finally
+			{
+				Application.ThreadException -= handler;
+			}
+			return errors;
+		}
+
+		// 受付＋ opens the entry of visitors, which reads today's reservations from w.ac's table (its Load); past
+		// that, its 新規 (customer and pet) and ペット (pets of a registered customer) register through the
+		// reception screen, whose registrations read w.ac's tables.
+		[Theory]
+		[InlineData("btn_cust_pet_Click")]
+		[InlineData("btn_pet_Click")]
+		public void ReceptionPlusRegistersCustomersAndPets(string choice)
+		{
+			FormReceptionEpark screen = Screen();
+			Button plus = VisitorButton(screen, false, 1);
+			Exception stop = null;
+			List<Exception> errors;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => { if (f is DialogVisitorAdd) Reflect.Click(f, choice); };
+				errors = LoopErrors(() => stop = Record.Exception(() => Reflect.Call(screen, "btn_reception_plus_Click", plus, EventArgs.Empty)));
+				Assert.Contains(closer.Seen, f => f is DialogVisitorAdd);
+			}
+			Assert.Equal("受付＋", plus.Text);
+			Assert.IsType<TypeInitializationException>(Assert.Single(errors));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+
+		// The entry of a new customer and pets, as the reception screen and the calling history open it: OK hands
+		// back the number, the name and the named pets.
+		[Fact]
+		public void CustomerAndPetEntryHandsBackTheNewCustomer()
+		{
+			DialogVisitorAddCustPet entry = new DialogVisitorAddCustPet(true);
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f =>
+				{
+					((TextBox)Reflect.Get(f, "tbx_customer_no")).Text = "1001";
+					((TextBox)Reflect.Get(f, "tbx_custname_family")).Text = "山田";
+					((TextBox)Reflect.Get(f, "tbx_custname_first")).Text = "花子";
+					((NumericUpDown)Reflect.Get(f, "updown_pet_count")).Value = 2;
+					((TextBox)Reflect.Get(f, "tbx_pet1")).Text = "ポチ";
+					((TextBox)Reflect.Get(f, "tbx_pet2")).Text = "タマ";
+					Reflect.Click(f, "btn_ok_Click");
+				};
+				Assert.Equal(DialogResult.OK, entry.ShowDialog());
+			}
+			Assert.Equal("1001", entry.cust_no);
+			Assert.Equal("山田", entry.cust_name_family);
+			Assert.Equal("花子", entry.cust_name_first);
+			Assert.Equal(new[] { "ポチ", "タマ" }, entry.pet_name_list);
+		}
+
+		// 次の番号 and the free numbers from a start (範囲保存, 再検索) read the customer numbers in w.ac's table.
+		[Theory]
+		[InlineData("btn_nextnumber_Click")]
+		[InlineData("btn_rangesave_Click")]
+		[InlineData("btn_searchagain_Click")]
+		public void CustomerNumbersAreReadFromTheCustomers(string handler)
+		{
+			DialogVisitorAddCustPet entry = new DialogVisitorAddCustPet(true);
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Click(entry, handler));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+
+		// A visitor's button (plain and EPARK list) opens the visitor's actions (診察, 入院, 状態変更 …); the menu's
+		// own colours come from w.ac.
+		[Theory]
+		[InlineData(false, "btn_visitor_action_Click")]
+		[InlineData(true, "btn_visitor_action_Epark_Click")]
+		public void VisitorButtonOpensTheVisitorsActions(bool epark, string handler)
+		{
+			FormReceptionEpark screen = Screen();
+			Button row = VisitorButton(screen, epark, 0);
+			List<Exception> errors;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				errors = LoopErrors(() => Reflect.Call(screen, handler, row, EventArgs.Empty));
+			}
+			Exception stop = Assert.IsType<TypeInitializationException>(errors.First());
+			Assert.Contains("DialogVisitorActionButton", stop.StackTrace);
+		}
+
+		// A stay's button opens the stay's actions for what the stay allows: whether the pet came today is read
+		// from w.ac's table.
+		[Fact]
+		public void StayButtonReadsTheStay()
+		{
+			FormReceptionEpark screen = Screen();
+			DataTable stays = OneRow();
+			Reflect.Set(screen, "m_vTblHospList", stays);
+			Reflect.Set(screen, "m_vTblHospListFilter", stays);
+			Reflect.Call(screen, "DispHospList_Sub");
+			Button row = RowButton(screen, "m_oHostedButtonControlListHospList", 0);
+
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(screen, "btn_hosp_action_Click", row, EventArgs.Empty));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+
+		// The customer screen's 入院 registers the shown pet's stay (pet hotel) on the reception screen, which
+		// reads the pet from w.ac's table.
+		[Fact]
+		public void CustomerHospButtonAddsThePetsStay()
+		{
+			MDIParentStart main = ChildScreenTests.Started();
+			Reflect.Click(main.childFormHome, "btn_cust_Click");
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Click(main.childFormCustInfo, "HospButton_Click"));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+	}
+}
