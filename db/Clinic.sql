@@ -29,7 +29,40 @@ CREATE TABLE MST_BLOOD_EXAM_NAME (
 
 CREATE TABLE MST_BLOOD_EXAM_ITEM (
     ITEM_KEY int,
-    KENSA_KEY int
+    KENSA_KEY int,
+    ITEM_CODE int,
+    DISPLAY_NO int,
+    ITEM_SEQ int,
+    KENSA_ITEM_NAME nvarchar(40) COLLATE NOCASE,
+    KENSA_SUB_ITEM_NAME nvarchar(40) COLLATE NOCASE,
+    UNIT nvarchar(10) COLLATE NOCASE,
+    DISPLAY_DIGIT nvarchar(2) COLLATE NOCASE,
+    DOG_PLAIN_MIN nvarchar(6) COLLATE NOCASE,
+    DOG_PLAIN_MAX nvarchar(6) COLLATE NOCASE,
+    DOG_ACID_MIN nvarchar(6) COLLATE NOCASE,
+    DOG_ACID_MAX nvarchar(6) COLLATE NOCASE,
+    DOG_GLUC_MIN nvarchar(6) COLLATE NOCASE,
+    DOG_GLUC_MAX nvarchar(6) COLLATE NOCASE,
+    CAT_PLAIN_MIN nvarchar(6) COLLATE NOCASE,
+    CAT_PLAIN_MAX nvarchar(6) COLLATE NOCASE,
+    CAT_ACID_MIN nvarchar(6) COLLATE NOCASE,
+    CAT_ACID_MAX nvarchar(6) COLLATE NOCASE,
+    CAT_GLUC_MIN nvarchar(6) COLLATE NOCASE,
+    CAT_GLUC_MAX nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER1_MIN nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER1_MAX nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER2_MIN nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER2_MAX nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER3_MIN nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER3_MAX nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER4_MIN nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER4_MAX nvarchar(6) COLLATE NOCASE,
+    TYPICAL_USER2 nvarchar(20) COLLATE NOCASE,
+    TYPICAL_USER3 nvarchar(20) COLLATE NOCASE,
+    TYPICAL_USER4 nvarchar(20) COLLATE NOCASE,
+    EVAL_HIGH nvarchar(10) COLLATE NOCASE,
+    EVAL_NRML nvarchar(10) COLLATE NOCASE,
+    EVAL_LOW nvarchar(10) COLLATE NOCASE
 );
 
 CREATE TABLE MST_BLOOD_EXAM_FORMAT (
@@ -161,7 +194,14 @@ CREATE TABLE MST_PRT_SETTING (
     fila_kensa_style nvarchar(10) COLLATE NOCASE,
     kyoken_style nvarchar(10) COLLATE NOCASE,
     neko_kensa_style nvarchar(10) COLLATE NOCASE,
-    kyoken_postpone_style nvarchar(10) COLLATE NOCASE
+    kyoken_postpone_style nvarchar(10) COLLATE NOCASE,
+    jissi_type_0 bit NOT NULL DEFAULT 0,
+    jissi_hosoku_0 nvarchar(400) COLLATE NOCASE NOT NULL DEFAULT '',
+    jissi_type_1 nvarchar(100) COLLATE NOCASE NOT NULL DEFAULT '',
+    jissi_hosoku_1 bit NOT NULL DEFAULT 0,
+    jissi_yobi_1 nvarchar(400) COLLATE NOCASE NOT NULL DEFAULT '',
+    jissi_type_2 bit NOT NULL DEFAULT 0,
+    jissi_yobi_2 nvarchar(400) COLLATE NOCASE NOT NULL DEFAULT ''
 );
 
 CREATE TABLE MST_PRT_POS (
@@ -323,3 +363,41 @@ CREATE TABLE IF NOT EXISTS _procedures (
 );
 INSERT INTO _procedures (name, params, body) VALUES ('SP_MST_SYSTEM_SELECT', '@table', 'SELECT * FROM MST_SYSTEM');
 INSERT INTO _procedures (name, params, body) VALUES ('SP_MST_SYSTEM_UPDATE', '@table, @etc_option', 'UPDATE MST_SYSTEM SET etc_option = @etc_option');
+
+-- 狂犬病の連絡票コメント (DialogPvntKyokenCo) は MST_PRT_SETTING の1行に持つ; 動画の保存先 (FormMoviePath) も1行
+INSERT INTO MST_PRT_SETTING (vac_style) VALUES (NULL);
+INSERT INTO MST_MOVIE (MOVIE_PATH) VALUES (NULL);
+
+-- セット料金 (FormSetRyokin, DialogSetRyokinAddEdit) と、その明細が結ぶ料金マスタ・料金分類の列
+CREATE TABLE MST_SPECSET (
+    SET_ID int,
+    SET_NAME nvarchar(100) COLLATE NOCASE
+);
+
+CREATE TABLE MST_SPECSET_DETAIL (
+    SET_ID int,
+    PRCCLSS_ID int,
+    PRCITM_ID int,
+    UNITPRICE int
+);
+
+CREATE TABLE MST_RYOKIN (
+    RYOSTA_ID int,
+    ITEM_ID int,
+    ITEM nvarchar(100) COLLATE NOCASE,
+    RYOSTA_DATE datetime,
+    RYOFIN_DATE datetime,
+    TYPE int
+);
+
+CREATE TABLE MST_RYOKIN_CATEGORY (
+    TYPE_ID int,
+    CATEGORY_NAME nvarchar(100) COLLATE NOCASE
+);
+
+-- 猫の検査の一般名と検査項目 (DialogPvntNekoKensaCo): 行は印字順 seq で決まる
+CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
+    seq int,
+    general_name nvarchar(100) COLLATE NOCASE,
+    kensa_item_name nvarchar(400) COLLATE NOCASE
+);

@@ -228,7 +228,7 @@ Partial Public Class DialogPvntAntibodyExam
         End If
 
         ' The selected value is both the caption text and the argument for refreshing the grids.
-        Dim filter As String = cbbx_pet_kind.SelectedValue.ToString
+        Dim filter As String = cbbx_pet_kind.Text
         Me.lbl_abt_cap.Text = ABT_CAP & filter & ABT_CAP_END
         DispAbtExaminfo(filter)
 

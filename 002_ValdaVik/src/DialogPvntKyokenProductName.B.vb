@@ -13,30 +13,30 @@ Partial Public Class DialogPvntKyokenProductName
     End Class
 
     ''' <summary>
-    ''' メッセージ (W.ap)
+    ''' メッセージ
     ''' </summary>
     Private NotInheritable Class fMessage
         Friend NotInheritable Class cMsg
-            Friend Shared ReadOnly Q_K_Commit As String = W.ap.fMessage_Q_K_Commit()
-            Friend Shared ReadOnly Q_T_Commit As String = W.ap.fMessage_Q_T_Commit()
-            Friend Shared ReadOnly Q_K_Cancel As String = W.ap.fMessage_Q_K_Cancel()
-            Friend Shared ReadOnly Q_T_Confirmation As String = W.ap.fMessage_Q_T_Confirmation()
-            Friend Shared ReadOnly I_K_Insert As String = W.ap.fMessage_I_K_Insert()
-            Friend Shared ReadOnly I_K_Update As String = W.ap.fMessage_I_K_Update()
-            Friend Shared ReadOnly I_K_Delete As String = W.ap.fMessage_I_K_Delete()
-            Friend Shared ReadOnly E_K_SelGrid As String = W.ap.fMessage_E_K_SelGrid()
-            Friend Shared ReadOnly E_K_SelGrid1 As String = W.ap.fMessage_E_K_SelGrid1()
-            Friend Shared ReadOnly E_T_Confirmation As String = W.ap.fMessage_E_T_Confirmation()
-            Friend Shared ReadOnly E_T_Selection As String = W.ap.fMessage_E_T_Selection()
+            Friend Shared ReadOnly Q_K_Commit As String = "製品名の一覧を保存します。よろしいですか？"
+            Friend Shared ReadOnly Q_T_Commit As String = "保存の確認"
+            Friend Shared ReadOnly Q_K_Cancel As String = "変更を保存せずに閉じます。よろしいですか？"
+            Friend Shared ReadOnly Q_T_Confirmation As String = "確認"
+            Friend Shared ReadOnly I_K_Insert As String = "製品名を追加しました。"
+            Friend Shared ReadOnly I_K_Update As String = "製品名を変更しました。"
+            Friend Shared ReadOnly I_K_Delete As String = "製品名を削除しました。"
+            Friend Shared ReadOnly E_K_SelGrid As String = "編集する製品名を選択してください。"
+            Friend Shared ReadOnly E_K_SelGrid1 As String = "削除する製品名を選択してください。"
+            Friend Shared ReadOnly E_T_Confirmation As String = "確認"
+            Friend Shared ReadOnly E_T_Selection As String = "選択"
         End Class
     End Class
 
     ''' <summary>
-    ''' 削除確認のメッセージ (W.ap)
+    ''' 削除確認のメッセージ ({0} は製品名)
     ''' </summary>
     Private NotInheritable Class msg
-        Friend Shared ReadOnly Q_K_DELETE As String = W.ap.msg_Q_K_DELETE()
-        Friend Shared ReadOnly Q_T_DELETE As String = W.ap.msg_Q_T_DELETE()
+        Friend Shared ReadOnly Q_K_DELETE As String = "製品名「{0}」を削除します。よろしいですか？"
+        Friend Shared ReadOnly Q_T_DELETE As String = "削除の確認"
     End Class
 
 End Class

@@ -1,10 +1,10 @@
 Partial Public Class DialogPvntNekoKensaCoAddEdit
 
-    '文言 (W.ap)
-    Private Shared ReadOnly Const_ShinkiTouroku As String = W.ap.NekoKensaCo_Const_ShinkiTouroku()
-    Private Shared ReadOnly Const_Touroku As String = W.ap.NekoKensaCo_Const_Touroku()
-    Private Shared ReadOnly Const_Henshu As String = W.ap.NekoKensaCo_Const_Henshu()
-    Private Shared ReadOnly Const_Henkou As String = W.ap.NekoKensaCo_Const_Henkou()
+    '文言
+    Private Shared ReadOnly Const_ShinkiTouroku As String = "一般名と検査項目の新規登録"
+    Private Shared ReadOnly Const_Touroku As String = "登録"
+    Private Shared ReadOnly Const_Henshu As String = "一般名と検査項目の編集"
+    Private Shared ReadOnly Const_Henkou As String = "変更"
 
     'MST_PVNT_PRT_NEKO_KENSA_CO の列 (DialogPvntNekoKensaCo と同じ列)
     Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Id As String = W.ap.seq_()

@@ -148,21 +148,21 @@ Partial Public Class FormKensaItems
         End Class
     End Class
 
-    ' 文字列リソース (W.ap)
+    ' 基準値の枠の見出し
     Private NotInheritable Class I
         Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE2 As String
             Get
-                Return CStr(Global.W.ap.KENSA_TYPICAL_TITLE2())
+                Return "基準値 (コード "
             End Get
         End Property
         Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE3 As String
             Get
-                Return CStr(Global.W.ap.KENSA_TYPICAL_TITLE3())
+                Return ")"
             End Get
         End Property
     End Class
 
-    ' 検査項目画面の定数: テーブル名・接続 (W.ad)、列名・文言 (W.ap)
+    ' 検査項目画面の定数: テーブル名・接続 (W.ad)、列名 (MST_BLOOD_EXAM_ITEM, MST_BLOOD_EXAM_USER)・文言
     Private NotInheritable Class sm
         Friend Enum TYPE As Integer
             Q
@@ -174,7 +174,7 @@ Partial Public Class FormKensaItems
         ''' <summary>種類と処理に応じたメッセージ</summary>
         Friend Shared Function Msg(ByVal type As TYPE, ByVal mode As MODE) As String
             If type = sm.TYPE.Q AndAlso mode = sm.MODE.Update Then
-                Return CStr(Global.W.ap.smMsgQUpdate())
+                Return "検査項目を登録します。よろしいですか？"
             End If
             Return ""
         End Function
@@ -200,204 +200,204 @@ Partial Public Class FormKensaItems
         End Property
         Friend Shared ReadOnly Property [IsNot] As String
             Get
-                Return CStr(Global.W.ap.smIsNot())
+                Return "（使用しない）"
             End Get
         End Property
         Friend NotInheritable Class CLM
             Friend Shared ReadOnly Property CAT_ACID_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_CAT_ACID_MAX())
+                    Return "CAT_ACID_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property CAT_ACID_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_CAT_ACID_MIN())
+                    Return "CAT_ACID_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property CAT_GLUC_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_CAT_GLUC_MAX())
+                    Return "CAT_GLUC_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property CAT_GLUC_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_CAT_GLUC_MIN())
+                    Return "CAT_GLUC_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property CAT_PLAIN_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_CAT_PLAIN_MAX())
+                    Return "CAT_PLAIN_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property CAT_PLAIN_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_CAT_PLAIN_MIN())
+                    Return "CAT_PLAIN_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property DISPLAY_DIGIT As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DISPLAY_DIGIT())
+                    Return "DISPLAY_DIGIT"
                 End Get
             End Property
             Friend Shared ReadOnly Property DISPLAY_NO As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DISPLAY_NO())
+                    Return "DISPLAY_NO"
                 End Get
             End Property
             Friend Shared ReadOnly Property DOG_ACID_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DOG_ACID_MAX())
+                    Return "DOG_ACID_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property DOG_ACID_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DOG_ACID_MIN())
+                    Return "DOG_ACID_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property DOG_GLUC_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DOG_GLUC_MAX())
+                    Return "DOG_GLUC_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property DOG_GLUC_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DOG_GLUC_MIN())
+                    Return "DOG_GLUC_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property DOG_PLAIN_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DOG_PLAIN_MAX())
+                    Return "DOG_PLAIN_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property DOG_PLAIN_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_DOG_PLAIN_MIN())
+                    Return "DOG_PLAIN_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property EXAM_USER_DISPLAY As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_EXAM_USER_DISPLAY())
+                    Return "is_use"
                 End Get
             End Property
             Friend Shared ReadOnly Property EXAM_USER_TITLE As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_EXAM_USER_TITLE())
+                    Return "name1"
                 End Get
             End Property
             Friend Shared ReadOnly Property ITEM_CODE As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_ITEM_CODE())
+                    Return "ITEM_CODE"
                 End Get
             End Property
             Friend Shared ReadOnly Property KENSA_ITEM_NAME As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_KENSA_ITEM_NAME())
+                    Return "KENSA_ITEM_NAME"
                 End Get
             End Property
             Friend Shared ReadOnly Property KENSA_SUB_ITEM_NAME As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_KENSA_SUB_ITEM_NAME())
+                    Return "KENSA_SUB_ITEM_NAME"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER1_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER1_MAX())
+                    Return "TYPICAL_USER1_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER1_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER1_MIN())
+                    Return "TYPICAL_USER1_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER2 As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER2())
+                    Return "TYPICAL_USER2"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER2_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER2_MAX())
+                    Return "TYPICAL_USER2_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER2_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER2_MIN())
+                    Return "TYPICAL_USER2_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER3 As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER3())
+                    Return "TYPICAL_USER3"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER3_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER3_MAX())
+                    Return "TYPICAL_USER3_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER3_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER3_MIN())
+                    Return "TYPICAL_USER3_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER4 As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER4())
+                    Return "TYPICAL_USER4"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER4_MAX As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER4_MAX())
+                    Return "TYPICAL_USER4_MAX"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPICAL_USER4_MIN As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_TYPICAL_USER4_MIN())
+                    Return "TYPICAL_USER4_MIN"
                 End Get
             End Property
             Friend Shared ReadOnly Property UNIT As String
                 Get
-                    Return CStr(Global.W.ap.smCLM_UNIT())
+                    Return "UNIT"
                 End Get
             End Property
         End Class
         Friend NotInheritable Class WHERE
             Friend Shared ReadOnly Property DISPLAY_NO As String
                 Get
-                    Return CStr(Global.W.ap.smWHERE_DISPLAY_NO())
+                    Return "DISPLAY_NO = "
                 End Get
             End Property
             Friend Shared ReadOnly Property ITEM_CODE As String
                 Get
-                    Return CStr(Global.W.ap.smWHERE_ITEM_CODE())
+                    Return "ITEM_CODE = "
                 End Get
             End Property
         End Class
         Friend NotInheritable Class STR
             Friend Shared ReadOnly Property COMPLETE_ADD_SUCCESS As String
                 Get
-                    Return CStr(Global.W.ap.smSTR_COMPLETE_ADD_SUCCESS())
+                    Return "検査項目を追加しました。"
                 End Get
             End Property
             Friend Shared ReadOnly Property COMPLETE_UPDATE_SUCCESS As String
                 Get
-                    Return CStr(Global.W.ap.smSTR_COMPLETE_UPDATE_SUCCESS())
+                    Return "検査項目を更新しました。"
                 End Get
             End Property
             Friend Shared ReadOnly Property CONFIRM As String
                 Get
-                    Return CStr(Global.W.ap.smSTR_CONFIRM())
+                    Return "確認"
                 End Get
             End Property
             Friend Shared ReadOnly Property RANGE_ERROR As String
                 Get
-                    Return CStr(Global.W.ap.smSTR_RANGE_ERROR())
+                    Return " の基準値の下限が上限を超えています。"
                 End Get
             End Property
         End Class
         Friend NotInheritable Class COL
             Friend Shared ReadOnly Property ITEM_CODE As String
                 Get
-                    Return CStr(Global.W.ap.smCOL_ITEM_CODE())
+                    Return "ITEM_CODE"
                 End Get
             End Property
         End Class

@@ -1,270 +1,271 @@
-' FormSetRyokin: its string holder ap (the hidden table W.ap, with the nested holders Pub_Msg, Com_Col, Grid_Col)
+' FormSetRyokin: its string holder ap (SQL pieces, with the nested holders Pub_Msg (messages), Com_Col (columns of
+' MST_SPECSET, MST_SPECSET_DETAIL, MST_RYOKIN, MST_RYOKIN_CATEGORY) and Grid_Col (the set grid's columns))
 
 Partial Class FormSetRyokin
     Friend NotInheritable Class ap
         Friend Shared ReadOnly Property Str_And As String
             Get
-                Return Global.W.ap.Str_And
+                Return " AND "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Asterisk As String
             Get
-                Return Global.W.ap.Str_Asterisk
+                Return "*"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Comma As String
             Get
-                Return Global.W.ap.Str_Comma
+                Return ", "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_DelEnd As String
             Get
-                Return Global.W.ap.Str_DelEnd
+                Return ";"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_DetailCol2 As String
             Get
-                Return Global.W.ap.Str_DetailCol2
+                Return ", PRCCLSS_ID"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_DetailCol3 As String
             Get
-                Return Global.W.ap.Str_DetailCol3
+                Return ", PRCITM_ID"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_DetailCol4 As String
             Get
-                Return Global.W.ap.Str_DetailCol4
+                Return ", UNITPRICE)"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Double As String
             Get
-                Return Global.W.ap.Str_Double
+                Return "　"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_EOL As String
             Get
-                Return Global.W.ap.Str_EOL
+                Return ");" & vbCrLf
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Equal As String
             Get
-                Return Global.W.ap.Str_Equal
+                Return " = "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_From As String
             Get
-                Return Global.W.ap.Str_From
+                Return " FROM "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_InsTbl As String
             Get
-                Return Global.W.ap.Str_InsTbl
+                Return " ("
             End Get
         End Property
         Friend Shared ReadOnly Property Str_LAngle As String
             Get
-                Return Global.W.ap.Str_LAngle
+                Return "<"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Null As String
             Get
-                Return Global.W.ap.Str_Null
+                Return "SET_ID, SET_NAME)"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_OrderBy As String
             Get
-                Return Global.W.ap.Str_OrderBy
+                Return " ORDER BY "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_RAngle As String
             Get
-                Return Global.W.ap.Str_RAngle
+                Return ">"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_SET_ID As String
             Get
-                Return Global.W.ap.Str_SET_ID
+                Return "SET_ID"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_SQuart As String
             Get
-                Return Global.W.ap.Str_SQuart
+                Return "'"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Select As String
             Get
-                Return Global.W.ap.Str_Select
+                Return "SELECT "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_ValNext As String
             Get
-                Return Global.W.ap.Str_ValNext
+                Return ", '"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_ValSep As String
             Get
-                Return Global.W.ap.Str_ValSep
+                Return "', N'"
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Values As String
             Get
-                Return Global.W.ap.Str_Values
+                Return " VALUES ("
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Where As String
             Get
-                Return Global.W.ap.Str_Where
+                Return " WHERE "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_Where_SET_ID As String
             Get
-                Return Global.W.ap.Str_Where_SET_ID
+                Return "SET_ID = "
             End Get
         End Property
         Friend Shared ReadOnly Property Str_sp As String
             Get
-                Return Global.W.ap.Str_sp
+                Return " "
             End Get
         End Property
         Friend NotInheritable Class Com_Col
             Friend Shared ReadOnly Property CATEGORY_NAME As String
                 Get
-                    Return Global.W.ap.Com_Col_CATEGORY_NAME
+                    Return "CATEGORY_NAME"
                 End Get
             End Property
             Friend Shared ReadOnly Property [ITEM] As String
                 Get
-                    Return Global.W.ap.Com_Col_ITEM
+                    Return "ITEM"
                 End Get
             End Property
             Friend Shared ReadOnly Property ITEM_ID As String
                 Get
-                    Return Global.W.ap.Com_Col_ITEM_ID
+                    Return "ITEM_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property PRCCLSS_ID As String
                 Get
-                    Return Global.W.ap.Com_Col_PRCCLSS_ID
+                    Return "PRCCLSS_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property PRCITM_ID As String
                 Get
-                    Return Global.W.ap.Com_Col_PRCITM_ID
+                    Return "PRCITM_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property RYOFIN_DATE As String
                 Get
-                    Return Global.W.ap.Com_Col_RYOFIN_DATE
+                    Return "RYOFIN_DATE"
                 End Get
             End Property
             Friend Shared ReadOnly Property RYOSTA_DATE As String
                 Get
-                    Return Global.W.ap.Com_Col_RYOSTA_DATE
+                    Return "RYOSTA_DATE"
                 End Get
             End Property
             Friend Shared ReadOnly Property RYOSTA_ID As String
                 Get
-                    Return Global.W.ap.Com_Col_RYOSTA_ID
+                    Return "RYOSTA_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property SET_ID As String
                 Get
-                    Return Global.W.ap.Com_Col_SET_ID
+                    Return "SET_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property SET_NAME As String
                 Get
-                    Return Global.W.ap.Com_Col_SET_NAME
+                    Return "SET_NAME"
                 End Get
             End Property
             Friend Shared ReadOnly Property [TYPE] As String
                 Get
-                    Return Global.W.ap.Com_Col_TYPE
+                    Return "TYPE"
                 End Get
             End Property
             Friend Shared ReadOnly Property TYPE_ID As String
                 Get
-                    Return Global.W.ap.Com_Col_TYPE_ID
+                    Return "TYPE_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property UNITPRICE As String
                 Get
-                    Return Global.W.ap.Com_Col_UNITPRICE
+                    Return "UNITPRICE"
                 End Get
             End Property
         End Class
         Friend NotInheritable Class Grid_Col
             Friend Shared ReadOnly Property SET_ID As String
                 Get
-                    Return Global.W.ap.Grid_Col_SET_ID
+                    Return "SET_ID"
                 End Get
             End Property
             Friend Shared ReadOnly Property SET_NAME As String
                 Get
-                    Return Global.W.ap.Grid_Col_SET_NAME
+                    Return "SET_NAME"
                 End Get
             End Property
         End Class
         Friend NotInheritable Class Pub_Msg
             Friend Shared ReadOnly Property MSG_ADD_COMPLETE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_ADD_COMPLETE
+                    Return "セットを追加しました。"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_DELETE_COMPLETE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_DELETE_COMPLETE
+                    Return "を削除しました。"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_DEL_CONFIRM As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_DEL_CONFIRM
+                    Return "を削除します。よろしいですか？"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_DEL_TILE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_DEL_TILE
+                    Return "削除の確認"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_EDIT_COMPLETE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_EDIT_COMPLETE
+                    Return "セットを変更しました。"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_ERR_UPDATE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_ERR_UPDATE
+                    Return "セット料金を保存できませんでした。"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_NOSELECT_DELETE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_NOSELECT_DELETE
+                    Return "削除するセットを選択してください。"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_QUESITON012 As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_QUESITON012
+                    Return "セット料金を保存します。よろしいですか？"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_RETURN_NOSAVE As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_RETURN_NOSAVE
+                    Return "変更を保存せずに戻ります。よろしいですか？"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_TITLE_CONFIRM As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_TITLE_CONFIRM
+                    Return "確認"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_TITLE_DEFAULT As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_TITLE_DEFAULT
+                    Return "セット料金の設定"
                 End Get
             End Property
             Friend Shared ReadOnly Property MSG_TITLE_ERROR As String
                 Get
-                    Return Global.W.ap.Pub_Msg_MSG_TITLE_ERROR
+                    Return "エラー"
                 End Get
             End Property
         End Class

@@ -51,6 +51,7 @@ Public Class PreventionMasterTests
             d.Answers.Enqueue(DialogResult.Yes)
             d.RunHandler(main, "btn_YoyakuShochi5_Click")
             Assert.Empty(Origins(d))
+            Assert.Equal({"MessageBoxForm|保存の確認|製品名の一覧を保存します。よろしいですか？"}, d.Messages)
         End Using
         Assert.Equal({"Rabivac", "Nobivac"}, listed)
         Assert.Equal({"Rabivac N", "Nobivac", "Rabisin"}, Names("SELECT ProductName FROM PvntKyoken_ProductName ORDER BY Seq"))
@@ -160,11 +161,18 @@ Public Class PreventionMasterTests
         Assert.Equal(1, after)
         Assert.Equal({"DHPPi"}, Names("SELECT vaccine_name FROM MST_PVNT_VACCINE"))
 
-        ' Antibody checks: the SELECTs are hidden, the dialog's catch shows the error, then the pet
-        ' kind list (hidden column names) stops.
-        met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_check", GetType(DialogPvntAntibodyExam))
+        ' Antibody checks: the SELECTs are hidden and the dialog's catch shows the error; the first
+        ' pet kind (the combo's text) is read and its list, which the hidden SELECT left unfilled,
+        ' stops. A fee code that is not in the fee master is refused with its message.
+        met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_check", GetType(DialogPvntAntibodyExam),
+                  Sub(f)
+                      Member(Of TextBox)(f, "tbx_abt_ryokin_no").Text = "123"
+                      ScreenDriver.Handler(f, "tbx_abt_ryokin_no_Leave")
+                  End Sub)
         Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|ExecuteReader: CommandText property has not been initialized"))
-        Assert.Contains(met, Function(m) m.StartsWith("NullReferenceException at ValdaVik.DialogPvntAntibodyExam.cbbx_pet_kind_SelectedIndexChanged"))
+        Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|エラー|入力された料金コードは料金マスタにありません。"))
+        Assert.Contains(met, Function(m) m.Contains("at ValdaVik.DialogPvntAntibodyExam.DispAbtExaminfo"))
+        Assert.DoesNotContain(met, Function(m) m.Contains("at ValdaVik.DialogPvntAntibodyExam.cbbx_pet_kind_SelectedIndexChanged"))
     End Sub
 
     <Fact>
@@ -182,23 +190,34 @@ Public Class PreventionMasterTests
     End Sub
 
     <Fact>
-    Public Sub Rabies_HealthCentresPostponeManufacturers_StopAtHiddenText()
+    Public Sub Rabies_HealthCentresPostponeManufacturers_StopAtHiddenText_ManufacturerAddOpens()
         Dim rows As Integer = -1
         Dim met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_hc", GetType(DialogPvntKyoken),
                       Sub(f) rows = Member(Of DataTable)(f, "mdt_hc_data").Rows.Count)
         ' The SELECT is hidden text: Load's catch leaves the list empty.
         Assert.Empty(met)
         Assert.Equal(0, rows)
+        ' The manufacturers' list is empty the same way; its add dialog comes up with its captions.
+        Dim shown As String = Nothing
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_manufacturer", GetType(DialogPvntKyokenManufacturer),
-                  Sub(f) rows = Member(Of DataTable)(f, "dt").Rows.Count)
+                  Sub(f)
+                      rows = Member(Of DataTable)(f, "dt").Rows.Count
+                      WhenShown(Of DialogPvntKyokenManufacturerAddEdit)(Sub(a)
+                                                                            shown = String.Join("|", a.Name, a.Text, Member(Of Label)(a, "Label2").Text, Member(Of Button)(a, "btn_ok").Text, Member(Of Button)(a, "btn_cancel").Text)
+                                                                            Press(a, "btn_cancel")
+                                                                        End Sub)
+                      Press(f, "btn_add_item")
+                  End Sub)
+        CheckErrors()
         Assert.Empty(met)
         Assert.Equal(0, rows)
+        Assert.Equal("DialogPvntKyokenManufacturerAddEdit|製造元の新規|製造元|登録|キャンセル", shown)
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_postpone_reason", GetType(DialogPvntKyokenPostpone))
         Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntKyokenPostpone.InitializeComponent"))
     End Sub
 
     <Fact>
-    Public Sub PrtSetting_StyleAndFilariaCatRabiesComments_StopAtHiddenText()
+    Public Sub PrtSetting_StyleAndFilariaComments_StopAtHiddenText()
         Sql("DELETE FROM MST_PRT_SETTING; DELETE FROM MST_PRT_POS")
         Sql("INSERT INTO MST_PRT_POS (sLocations) VALUES ('2,-1')")
         ' The style dialog's combo items are hidden text: its InitializeComponent (aaa) stops.
@@ -206,13 +225,86 @@ Public Class PreventionMasterTests
         Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntPrtStyle.aaa"))
         met = Run("btn_YoyakuShochi6_Click", GetType(FormPvntPrtSetting), "btn_fila_co", Nothing)
         Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntPrtFilaKensaCo.InitializeComponent"))
-        ' The rabies comments' SELECT is hidden: its catch shows the stand-in's error.
-        met = Run("btn_YoyakuShochi6_Click", GetType(FormPvntPrtSetting), "btn_kyoken_co", GetType(DialogPvntKyokenCo))
-        Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|near ""MST_PRT_SETTING"": syntax error"))
-        ' The cat test comments' table has only hidden column names, so it is not in the schema.
-        met = Run("btn_YoyakuShochi6_Click", GetType(FormPvntPrtSetting), "btn_neko_co", GetType(DialogPvntNekoKensaCo))
-        Assert.Contains(met, Function(m) m.StartsWith("SqlException at ValdaVik.DialogPvntNekoKensaCo.DialogPvntNeko_Load"))
         Assert.Equal({"2,-1"}, Names("SELECT sLocations FROM MST_PRT_POS"))
         Assert.Empty(Names("SELECT vac_style FROM MST_PRT_SETTING"))
+    End Sub
+
+    ''' <summary>The rabies notice comments: the settings row is read into the dialog, two notices are
+    ''' changed (the text check turns a typed quote into a full-width one), a first OK is answered No,
+    ''' the second saves.</summary>
+    <Fact>
+    Public Sub PrtSetting_RabiesNoticeComments_LoadAndSave()
+        Sql("DELETE FROM MST_PRT_SETTING")
+        Sql("INSERT INTO MST_PRT_SETTING (jissi_type_0, jissi_hosoku_0, jissi_type_1, jissi_hosoku_1, jissi_yobi_1) VALUES (1, N'来院できません', N'延期のお知らせ', 1, N'体調不良')")
+        Dim shown As String = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntPrtSetting)(Sub(f)
+                                            Press(f, "btn_kyoken_co")
+                                            f.Close()
+                                        End Sub)
+            d.On(Of DialogPvntKyokenCo)(Sub(k)
+                                            shown = String.Join("|", Member(Of CheckBox)(k, "cbx_co").Checked, Member(Of TextBox)(k, "tbx_co").Text,
+                                                                Member(Of TextBox)(k, "tbx_postpone_title").Text, Member(Of CheckBox)(k, "cbx_postpone_co").Checked,
+                                                                Member(Of TextBox)(k, "tbx_postpone_co").Text, Member(Of CheckBox)(k, "cbx_collective").Checked)
+                                            Member(Of TextBox)(k, "tbx_co").Text = "O'Neil 様は来院できません"
+                                            Member(Of CheckBox)(k, "cbx_collective").Checked = True
+                                            Member(Of TextBox)(k, "tbx_collective").Text = "代理入力"
+                                            Press(k, "btn_ok")
+                                            Press(k, "btn_ok")
+                                        End Sub)
+            d.Answers.Enqueue(DialogResult.No)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_YoyakuShochi6_Click")
+            Assert.Empty(Origins(d))
+            Assert.Equal(2, d.Messages.Where(Function(m) m.Contains("連絡票のコメントを登録します。よろしいですか？")).Count())
+        End Using
+        Assert.Equal("True|来院できません|延期のお知らせ|True|体調不良|False", shown)
+        Dim row = Rows("SELECT jissi_type_0, jissi_hosoku_0, jissi_type_1, jissi_hosoku_1, jissi_yobi_1, jissi_type_2, jissi_yobi_2 FROM MST_PRT_SETTING").Rows.Cast(Of DataRow)().Single()
+        Assert.Equal({"True", "O’Neil 様は来院できません", "延期のお知らせ", "True", "体調不良", "True", "代理入力"}, row.ItemArray.Select(Function(v) CStr(v)).ToArray())
+    End Sub
+
+    ''' <summary>The cat test comments: the two stored rows are listed; an edit with no row chosen is
+    ''' refused, a row is added and one deleted; saving rewrites the rows by their print order, and the
+    ''' update's text quotes are hidden text (W.ap.E), so the save rolls back and shows the error.</summary>
+    <Fact>
+    Public Sub PrtSetting_CatTestComments_ListAddDelete_SaveStopsAtHiddenQuote()
+        Sql("DELETE FROM MST_PVNT_PRT_NEKO_KENSA_CO")
+        Sql("INSERT INTO MST_PVNT_PRT_NEKO_KENSA_CO (seq, general_name, kensa_item_name) VALUES (1, 'FeLV', N'抗原'), (2, 'FIV', N'抗体')")
+        Dim listed As String() = Nothing, after As String() = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntPrtSetting)(Sub(f)
+                                            Press(f, "btn_neko_co")
+                                            f.Close()
+                                        End Sub)
+            d.On(Of DialogPvntNekoKensaCoAddEdit)(Sub(a)
+                                                      Member(Of TextBox)(a, "tbx_name").Text = "FIP"
+                                                      Member(Of TextBox)(a, "tbx_comment").Text = "PCR"
+                                                      Press(a, "btn_ok")
+                                                  End Sub)
+            d.On(Of DialogPvntNekoKensaCo)(Sub(c)
+                                               Dim grid = Member(Of C1FlexGrid)(c, "c1fg_neko_kensa_co")
+                                               listed = GridColumn(grid, "general_name")
+                                               grid.Row = -1
+                                               Press(c, "btn_edit_item")
+                                               Press(c, "btn_add_item")
+                                               grid.Row = grid.Rows.Fixed
+                                               Press(c, "btn_delete_item")
+                                               after = GridColumn(grid, "general_name").Zip(GridColumn(grid, "seq"), Function(n, q) n & q).ToArray()
+                                               Press(c, "btn_ok")
+                                               Press(c, "btn_cancel")
+                                           End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK, DialogResult.Yes}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_YoyakuShochi6_Click")
+            Assert.Empty(Origins(d))
+            Assert.StartsWith("MessageBoxForm|確認|行を選択してから操作を実行してください。", d.Messages(0))
+            Assert.Contains("「FeLV」を削除します。", d.Messages(1))
+            Assert.Contains("一般名と検査項目を上書き保存します。", d.Messages(2))
+            Assert.Contains("syntax error", d.Messages(3))
+        End Using
+        Assert.Equal({"FeLV", "FIV"}, listed)
+        Assert.Equal({"FIV1", "FIP2"}, after)
+        Assert.Equal({"FeLV", "FIV"}, Names("SELECT general_name FROM MST_PVNT_PRT_NEKO_KENSA_CO ORDER BY seq"))
     End Sub
 End Class

@@ -1,5 +1,6 @@
-' My.Resources names of group B (prevention masters): the hidden string table W.ap under other names;
-' each member reads W.ap's entry.
+' My.Resources names of group B (prevention masters): the readable names hold their own text (the rabies
+' notice comments' SQL pieces and MST_PRT_SETTING columns, messages, the manufacturer dialog's names and
+' captions); the obfuscated names read the hidden string table W.ap.
 Namespace Global.ValdaVik.My.Resources
 
     Partial Friend Module Resources
@@ -140,137 +141,138 @@ Namespace Global.ValdaVik.My.Resources
         End Property
         Friend ReadOnly Property E022() As String
             Get
-                Return Global.W.ap.E022()
+                Return "入力された料金コードは料金マスタにありません。"
             End Get
         End Property
         Friend ReadOnly Property ErrorText() As String
             Get
-                Return Global.W.ap.ErrorText()
+                Return "エラー"
             End Get
         End Property
         Friend ReadOnly Property FORM_TITLE_cfm() As String
             Get
-                Return Global.W.ap.FORM_TITLE_cfm()
+                Return "確認"
             End Get
         End Property
         Friend ReadOnly Property PvntKyokenDisp() As String
             Get
-                Return Global.W.ap.PvntKyokenDisp()
+                Return "SELECT * FROM "
             End Get
         End Property
         Friend ReadOnly Property PvntKyokenTourokU_() As String
             Get
-                Return Global.W.ap.PvntKyokenTourokU_()
+                Return "UPDATE "
             End Get
         End Property
         Friend ReadOnly Property PvntKyokenTourokU_2() As String
             Get
-                Return Global.W.ap.PvntKyokenTourokU_2()
+                Return " SET "
             End Get
         End Property
         Friend ReadOnly Property WHERE_type_2() As String
             Get
-                Return Global.W.ap.WHERE_type_2()
+                ' 印刷設定は1行だけなので条件は付けない
+                Return ""
             End Get
         End Property
         Friend ReadOnly Property daiiti_comma() As String
             Get
-                Return Global.W.ap.daiiti_comma()
+                Return "'"
             End Get
         End Property
         Friend ReadOnly Property hosoku_1() As String
             Get
-                Return Global.W.ap.hosoku_1()
+                Return ", jissi_hosoku_1 = "
             End Get
         End Property
         Friend ReadOnly Property jissi_hosoku_0() As String
             Get
-                Return Global.W.ap.jissi_hosoku_0()
+                Return "jissi_hosoku_0"
             End Get
         End Property
         Friend ReadOnly Property jissi_hosoku_1() As String
             Get
-                Return Global.W.ap.jissi_hosoku_1()
+                Return "jissi_hosoku_1"
             End Get
         End Property
         Friend ReadOnly Property jissi_hosoku_2() As String
             Get
-                Return Global.W.ap.jissi_hosoku_2()
+                Return ", jissi_hosoku_0 = N'"
             End Get
         End Property
         Friend ReadOnly Property jissi_type_0() As String
             Get
-                Return Global.W.ap.jissi_type_0()
+                Return "jissi_type_0"
             End Get
         End Property
         Friend ReadOnly Property jissi_type_1() As String
             Get
-                Return Global.W.ap.jissi_type_1()
+                Return "jissi_type_1"
             End Get
         End Property
         Friend ReadOnly Property jissi_type_2() As String
             Get
-                Return Global.W.ap.jissi_type_2()
+                Return "jissi_type_2"
             End Get
         End Property
         Friend ReadOnly Property jissi_type_3() As String
             Get
-                Return Global.W.ap.jissi_type_3()
+                Return "jissi_type_0 = "
             End Get
         End Property
         Friend ReadOnly Property jissi_type_4() As String
             Get
-                Return Global.W.ap.jissi_type_4()
+                Return ", jissi_type_1 = N'"
             End Get
         End Property
         Friend ReadOnly Property jissi_type_5() As String
             Get
-                Return Global.W.ap.jissi_type_5()
+                Return ", jissi_type_2 = "
             End Get
         End Property
         Friend ReadOnly Property jissi_yobi_1() As String
             Get
-                Return Global.W.ap.jissi_yobi_1()
+                Return "jissi_yobi_1"
             End Get
         End Property
         Friend ReadOnly Property jissi_yobi_2() As String
             Get
-                Return Global.W.ap.jissi_yobi_2()
+                Return "jissi_yobi_2"
             End Get
         End Property
         Friend ReadOnly Property kakunin_hors() As String
             Get
-                Return Global.W.ap.kakunin_hors()
+                Return "連絡票のコメントを登録します。よろしいですか？"
             End Get
         End Property
         Friend ReadOnly Property kyoken_hensh_er() As String
             Get
-                Return Global.W.ap.kyoken_hensh_er()
+                Return "連絡票のコメントを登録できませんでした。" & vbCrLf
             End Get
         End Property
         Friend ReadOnly Property powerDisp() As String
             Get
-                Return Global.W.ap.powerDisp()
+                Return "エラー"
             End Get
         End Property
         Friend ReadOnly Property sys_common_ab_title() As String
             Get
-                Return Global.W.ap.sys_common_ab_title()
+                Return "狂犬病予防注射は、獣医師の判断により延期しました。"
             End Get
         End Property
         Friend ReadOnly Property sys_common_kyoken_title() As String
             Get
-                Return Global.W.ap.sys_common_kyoken_title()
+                Return "狂犬病予防注射は、上記の理由により実施しませんでした。"
             End Get
         End Property
         Friend ReadOnly Property yobi_1() As String
             Get
-                Return Global.W.ap.yobi_1()
+                Return ", jissi_yobi_1 = N'"
             End Get
         End Property
         Friend ReadOnly Property yobi_2() As String
             Get
-                Return Global.W.ap.yobi_2()
+                Return ", jissi_yobi_2 = N'"
             End Get
         End Property
     End Module
@@ -278,57 +280,57 @@ Namespace Global.ValdaVik.My.Resources
     Friend NotInheritable Class PCKLibDB
         Friend Shared ReadOnly Property Manufacture() As String
             Get
-                Return Global.W.ap.PCKLibDB_Manufacture()
+                Return "製造元"
             End Get
         End Property
         Friend Shared ReadOnly Property addEditMaker() As String
             Get
-                Return Global.W.ap.PCKLibDB_addEditMaker()
+                Return "製造元の追加・編集"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_ok() As String
             Get
-                Return Global.W.ap.PCKLibDB_btn_ok()
+                Return "btn_ok"
             End Get
         End Property
         Friend Shared ReadOnly Property button1() As String
             Get
-                Return Global.W.ap.PCKLibDB_button1()
+                Return "Panel1"
             End Get
         End Property
         Friend Shared ReadOnly Property buttonCancel() As String
             Get
-                Return Global.W.ap.PCKLibDB_buttonCancel()
+                Return "btn_cancel"
             End Get
         End Property
         Friend Shared ReadOnly Property buttonCancel2() As String
             Get
-                Return Global.W.ap.PCKLibDB_buttonCancel2()
+                Return "キャンセル"
             End Get
         End Property
         Friend Shared ReadOnly Property buttonOK() As String
             Get
-                Return Global.W.ap.PCKLibDB_buttonOK()
+                Return "OK"
             End Get
         End Property
         Friend Shared ReadOnly Property fontName() As String
             Get
-                Return Global.W.ap.PCKLibDB_fontName()
+                Return "ＭＳ ゴシック"
             End Get
         End Property
         Friend Shared ReadOnly Property maker() As String
             Get
-                Return Global.W.ap.PCKLibDB_maker()
+                Return "tbx_manufacturer"
             End Get
         End Property
         Friend Shared ReadOnly Property tbx_maker() As String
             Get
-                Return Global.W.ap.PCKLibDB_tbx_maker()
+                Return "DialogPvntKyokenManufacturerAddEdit"
             End Get
         End Property
         Friend Shared ReadOnly Property term_of_payment() As String
             Get
-                Return Global.W.ap.PCKLibDB_term_of_payment()
+                Return "Label2"
             End Get
         End Property
     End Class
