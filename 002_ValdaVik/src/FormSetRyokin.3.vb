@@ -1,7 +1,8 @@
 Partial Class FormSetRyokin
 
     ''' <summary>
-    ''' セットの一覧を表示し、先頭のセットを選択する (選択で詳細の一覧も表示される)
+    ''' セットの一覧を表示し、先頭のセットを選択する (選択で詳細の一覧も表示される)。
+    ''' 編集・削除はセットがある時だけ押せる
     ''' </summary>
     Private Sub Show_specset()
 
@@ -14,6 +15,8 @@ Partial Class FormSetRyokin
                 .Item(row, ap.Grid_Col.SET_NAME) = dr(ap.Com_Col.SET_NAME)
             Next
             .EndUpdate()
+            btn_edit.Enabled = .Rows.Count > .Rows.Fixed
+            btn_del.Enabled = btn_edit.Enabled
 
             If .Rows.Count > .Rows.Fixed Then
                 .Row = .Rows.Fixed

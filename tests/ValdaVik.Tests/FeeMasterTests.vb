@@ -201,8 +201,7 @@ Public Class FeeMasterTests
     End Sub
 
     ''' <summary>Screens that stop at hidden text: the tax, receipt-proviso and print-style dialogs in
-    ''' InitializeComponent (combo items and resource keys are W.ap text), the fee sets in Load at their
-    ''' hidden SELECT (no handling there); no row is written.</summary>
+    ''' InitializeComponent (combo items and resource keys are W.ap text); no row is written.</summary>
     <Fact>
     Public Sub HiddenText_StopsTheirScreens()
         Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
@@ -210,27 +209,50 @@ Public Class FeeMasterTests
         Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecEtcTax)
         Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecPrtRcptProviso)
         Assert.Throws(Of ArgumentNullException)(Function() New DialogSpecPrtStyle)
-        Assert.IsAssignableFrom(Of SqlClient.SqlException)(LoadFailure(New FormSetRyokin))
         Assert.Equal({"1"}, Column("SELECT tax_type FROM MST_SPEC_ACCNT_SETTING"))
     End Sub
 
-    Private Shared Function LoadFailure(form As Form) As Exception
-        Dim failure As Exception = Nothing
-        Using owner As New Form, boxes As New MessageBoxAnswerer, closer As New System.Windows.Forms.Timer With {.Interval = 50}
-            ' Where the Load error goes to Application.ThreadException the form stays open: close it.
-            AddHandler closer.Tick, Sub() If form.Visible Then form.Close()
-            closer.Start()
-            Try
-                form.ShowDialog(owner)
-            Catch ex As Exception
-                failure = ex
-            End Try
-            form.Dispose()
+    ''' <summary>Fee sets: the two stored sets and the first set's total are shown; a new set is
+    ''' first confirmed without a name (refused), then named and given a fee item at its own price;
+    ''' the second set is deleted; the confirm button replaces the stored sets and their details.</summary>
+    <Fact>
+    Public Sub SetRyokin_AddSetWithItem_DeleteSet_AndSave()
+        Sql("DELETE FROM MST_SPECSET; DELETE FROM MST_SPECSET_DETAIL; DELETE FROM MST_RYOKIN; DELETE FROM MST_RYOKIN_CATEGORY")
+        Sql("INSERT INTO MST_RYOKIN_CATEGORY (TYPE_ID, CATEGORY_NAME) VALUES (1, N'診察'), (2, N'予防')")
+        Sql("INSERT INTO MST_RYOKIN (RYOSTA_ID, ITEM_ID, ITEM, TYPE) VALUES (1, 10, N'初診料', 1), (2, 20, N'混合ワクチン', 2)")
+        Sql("INSERT INTO MST_SPECSET (SET_ID, SET_NAME) VALUES (1, N'初診セット'), (2, N'予防セット')")
+        Sql("INSERT INTO MST_SPECSET_DETAIL (SET_ID, PRCCLSS_ID, PRCITM_ID, UNITPRICE) VALUES (1, 1, 10, 1500), (2, 2, 20, 6000)")
+        Dim listed As String = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormSetRyokin)(Sub(f)
+                                       Dim sets = Member(Of C1FlexGrid)(f, "c1fg_specset")
+                                       listed = String.Join("|", Enumerable.Range(sets.Rows.Fixed, GridRows(sets)).Select(Function(r) CStr(sets(r, "SET_NAME")))) & "|" & Member(Of Label)(f, "lbl_price_total").Text
+                                       Press(f, "btn_add")
+                                       sets.Row = sets.Rows.Fixed + 1
+                                       Press(f, "btn_del")
+                                       Press(f, "btn_ok")
+                                   End Sub)
+            d.On(Of DialogSetRyokinAddEdit)(Sub(a)
+                                                Press(a, "btn_ok")
+                                                Member(Of TextBox)(a, "tbx_set_name").Text = "健診セット"
+                                                Dim fees = Member(Of C1FlexGrid)(a, "c1fg_ryokin")
+                                                fees.Row = fees.Rows.Fixed + 1
+                                                Member(Of TextBox)(a, "tbx_price").Text = "5000"
+                                                Press(a, "btn_add_item")
+                                                Press(a, "btn_ok")
+                                            End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.OK}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_RyokinUriage2_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal({"MessageBoxForm|セット名を入力してください。", "MessageBoxForm|削除の確認|予防セット　<2>を削除します。よろしいですか？",
+                          "MessageBoxForm|セット料金の設定|セット料金を保存します。よろしいですか？"}, d.Messages)
         End Using
-        If failure Is Nothing AndAlso Errors.Count > 0 Then failure = Errors(0)
-        Errors.Clear()
-        Return failure
-    End Function
+        Assert.Equal("初診セット|予防セット|1,500", listed)
+        Assert.Equal({"1 初診セット", "3 健診セット"}, Column("SELECT SET_ID || ' ' || SET_NAME FROM MST_SPECSET ORDER BY SET_ID"))
+        Assert.Equal({"1 1 10 1500", "3 2 20 5000"}, Column("SELECT SET_ID || ' ' || PRCCLSS_ID || ' ' || PRCITM_ID || ' ' || UNITPRICE FROM MST_SPECSET_DETAIL ORDER BY SET_ID"))
+    End Sub
 
     ''' <summary>FormMain's fee button: no temporary data is found (its check query is hidden), so the
     ''' fresh fee screen opens, and its Load stops at the blank SELECT of the fee categories.</summary>

@@ -113,7 +113,7 @@ Public Class GeneralMasterTests
                                            Press(f, "btn_close")
                                        End Sub)
             d.On(Of ValdaVik.DialogEtcOption)(Sub(f)
-                                                   shown = Box(Of TextBox)(f, "tbx_ini").Text
+                                                   shown = String.Join("|", Box(Of TextBox)(f, "tbx_ini").Text, f.Name, f.Text, Box(Of Button)(f, "btn_ok").Text, Box(Of Button)(f, "btn_cancel").Text)
                                                    Box(Of TextBox)(f, "tbx_ini").Text = "[A]" & vbCrLf & "B=it's"
                                                    d.Answers.Enqueue(DialogResult.OK)
                                                    Press(f, "btn_ok")
@@ -123,7 +123,8 @@ Public Class GeneralMasterTests
             ' (W.ap.EXCEL_FORMAT_JYUDO_PARAM) and stops there, leaving the dialog open.
             Assert.Contains("GetExcelFormatJuyodo", DirectCast(d.Errors.Single(), ArgumentNullException).StackTrace)
         End Using
-        Assert.Equal("[A]", shown)
+        ' The dialog has no title bar: no caption and no control box.
+        Assert.Equal("[A]|DialogEtcOption||OK|キャンセル", shown)
         Assert.Equal("[A]" & vbCrLf & "B=it's", Value("SELECT etc_option FROM MST_SYSTEM"))
     End Sub
 
@@ -160,33 +161,34 @@ Public Class GeneralMasterTests
     End Sub
 
     <Fact>
-    Public Sub MoviePath_MakesTheFolderAndStopsAtItsHiddenUpdate()
+    Public Sub MoviePath_RefusesAReservedName_ThenMakesTheFolderAndSaves()
         Sql("DELETE FROM MST_MOVIE")
-        Sql("INSERT INTO MST_MOVIE (MOVIE_PATH) VALUES (N'C:\movie')")
-        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "movie-" & Guid.NewGuid().ToString("N"))
+        Sql("INSERT INTO MST_MOVIE (MOVIE_PATH) VALUES (N'C:\video')")
+        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "video-" & Guid.NewGuid().ToString("N"))
+        Dim shown As String = Nothing, warned As String = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             Dim result As DialogResult = DialogResult.None
             d.On(Of ValdaVik.FormMoviePath)(Sub(f)
-                                                 Try
-                                                     Box(Of TextBox)(f, "tbx_movie_path").Text = folder
-                                                 Catch ex As ArgumentNullException
-                                                     ' The reserved folder names it checks against are hidden text.
-                                                 End Try
+                                                 shown = Box(Of TextBox)(f, "tbx_movie_path").Text
+                                                 ' A reserved folder name in the path is warned about and OK saves nothing.
+                                                 Box(Of TextBox)(f, "tbx_movie_path").Text = System.IO.Path.Combine(folder, "tmpl")
+                                                 warned = Box(Of Label)(f, "lbl_warn").Text
+                                                 Press(f, "btn_ok")
+                                                 Box(Of TextBox)(f, "tbx_movie_path").Text = folder
                                                  d.Answers.Enqueue(DialogResult.OK)
                                                  Press(f, "btn_ok")
                                                  result = f.DialogResult
-                                                 Press(f, "btn_cancel")
                                              End Sub)
             d.RunHandler(main, "btn_Etc3_Click")
-            ' Load reads the row, but the column name is hidden text; the update's SQL is too, so it
-            ' rolls back, shows the error and keeps the screen open.
-            Assert.IsType(Of ArgumentNullException)(ScreenDriver.Cause(d.Errors.Single()))
-            Assert.Equal(2, d.Messages.Count)
-            Assert.Equal(DialogResult.None, result)
+            Assert.Empty(d.Errors)
+            Assert.Equal({"MessageBoxForm|システム管理|動画の保存先を変更します。よろしいですか？"}, d.Messages)
+            Assert.Equal(DialogResult.OK, result)
         End Using
+        Assert.Equal("C:\video", shown)
+        Assert.Equal("予約済みのフォルダ名「tmpl」は使用できません", warned)
         Assert.True(System.IO.Directory.Exists(folder))
         System.IO.Directory.Delete(folder)
-        Assert.Equal("C:\movie", Value("SELECT MOVIE_PATH FROM MST_MOVIE"))
+        Assert.Equal(folder, Value("SELECT MOVIE_PATH FROM MST_MOVIE"))
     End Sub
 
     <Fact>

@@ -123,18 +123,36 @@ Public Class LabAndPrintTests
     End Sub
 
     <Fact>
-    Public Sub KensaItems_LoadStopsAtTheHiddenExaminerColumns()
-        Sql("DELETE FROM MST_BLOOD_EXAM_USER")
+    Public Sub KensaItems_ListsTheItemsAndRanges_AddStopsAtTheEditorsHiddenCategories()
+        Sql("DELETE FROM MST_BLOOD_EXAM_USER; DELETE FROM MST_BLOOD_EXAM_ITEM")
         For i = 1 To 4
-            Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, '', 1)", i, "user" & i)
+            Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, '', @p2)", i, "user" & i, If(i <= 2, 1, 0))
         Next
-        ' FormBloodExamTypical opens the item screen plainly when no temporary data exists.
-        Using items As New ValdaVik.FormKensaItems
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(items, "FormKensaItems_Load", items, EventArgs.Empty))
-            ' The examiner title column (W.ap) is hidden text: LoadData stops reading the profile rows.
-            Assert.IsType(Of ArgumentNullException)(ex.InnerException)
-            Assert.Equal(4, DirectCast(Member(Of Object)(items, "blood_exam_user"), DataTable).Rows.Count)
+        Sql("INSERT INTO MST_BLOOD_EXAM_ITEM (ITEM_CODE, DISPLAY_NO, KENSA_ITEM_NAME, KENSA_SUB_ITEM_NAME, UNIT, DISPLAY_DIGIT, DOG_PLAIN_MIN, DOG_PLAIN_MAX) VALUES " &
+            "(101, 1, N'肝機能', 'GOT', 'U/L', '0', '17', '44'), (102, 2, N'肝機能', 'GPT', 'U/L', '0', '10', '100')")
+        Dim listed As String = Nothing, range As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormBloodExamTypical)(Sub(f)
+                                                        Press(f, "btn_item")
+                                                        Press(f, "btn_close")
+                                                    End Sub)
+            d.On(Of ValdaVik.FormKensaItems)(Sub(f)
+                                                  Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_kensa_items")
+                                                  listed = String.Join("|", Enumerable.Range(grid.Rows.Fixed, grid.Rows.Count - grid.Rows.Fixed).Select(Function(r) CStr(grid(r, "KENSA_SUB_ITEM_NAME")))) &
+                                                      "|" & Member(Of Label)(f, "lbl_typical_user2").Text & "|" & Member(Of Label)(f, "lbl_typical_user3").Text
+                                                  grid.Row = grid.Rows.Fixed + 1
+                                                  range = Member(Of GroupBox)(f, "gbx_typical").Text & "|" & Member(Of Label)(f, "lbl_dog_p_low").Text & "-" & Member(Of Label)(f, "lbl_dog_p_high").Text
+                                                  Press(f, "btn_add_item")
+                                              End Sub)
+            d.RunHandler(main, "btn_KenshaKekka1_Click")
+            ' The editor's category list is hidden text (W.ap): it stops while it is built.
+            Dim ex = ScreenDriver.Cause(d.Errors.Single())
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("DialogKensaItemAddEdit.InitializeComponent", ex.StackTrace)
         End Using
+        Assert.Equal("GOT|GPT|user2|（使用しない）", listed)
+        Assert.Equal("基準値 (コード 102)|10-100", range)
+        Assert.Equal(2L, Count("MST_BLOOD_EXAM_ITEM"))
     End Sub
 
     <Fact>

@@ -1,29 +1,30 @@
-' My.Resources.CommonResources: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.CommonResources: the option dialog's font, button captions, form name and (blank) title.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class CommonResources
         Friend Shared ReadOnly Property P_FONT_NAME() As String
             Get
-                Return Global.W.ap.P_FONT_NAME()
+                Return "ＭＳ ゴシック"
             End Get
         End Property
         Friend Shared ReadOnly Property P_BTN_OK() As String
             Get
-                Return Global.W.ap.P_BTN_OK()
+                Return "OK"
             End Get
         End Property
         Friend Shared ReadOnly Property P_BTN_CANCEL() As String
             Get
-                Return Global.W.ap.P_BTN_CANCEL()
+                Return "キャンセル"
             End Get
         End Property
         Friend Shared ReadOnly Property M1630_040_TITLE() As String
             Get
-                Return Global.W.ap.M1630_040_TITLE()
+                Return "DialogEtcOption"
             End Get
         End Property
         Friend Shared ReadOnly Property P_BTN_BLANK() As String
             Get
-                Return Global.W.ap.P_BTN_BLANK()
+                ' 題名なし: ControlBox も無いのでタイトルバーを出さない
+                Return ""
             End Get
         End Property
     End Class
