@@ -1,4 +1,5 @@
-' My.Resources.ap: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.Resources.ap: the hidden string table W.ap under another name; each obfuscated member reads W.ap's entry,
+' the readable ones (the insurance plan notice) hold their text.
 Namespace Global.ValdaVik.My.Resources
     Partial Friend Class ap
         Friend Shared ReadOnly Property bci() As String
@@ -733,12 +734,12 @@ Namespace Global.ValdaVik.My.Resources
         End Property
         Friend Shared ReadOnly Property InsPlanAlert() As String
             Get
-                Return Global.W.ap.InsPlanAlert()
+                Return "この保険のプランは変更できません。"
             End Get
         End Property
         Friend Shared ReadOnly Property InsPlanAlertTitle() As String
             Get
-                Return Global.W.ap.InsPlanAlertTitle()
+                Return "保険プラン"
             End Get
         End Property
         Friend Shared ReadOnly Property jng() As String

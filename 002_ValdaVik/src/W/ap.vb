@@ -3643,84 +3643,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Com_Col_CATEGORY_NAME() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_CATEGORY_NAME", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_ITEM() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_ITEM", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_ITEM_ID() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_ITEM_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_PRCCLSS_ID() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_PRCCLSS_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_PRCITM_ID() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_PRCITM_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_RYOFIN_DATE() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_RYOFIN_DATE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_RYOSTA_DATE() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_RYOSTA_DATE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_RYOSTA_ID() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_RYOSTA_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_SET_ID() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_SET_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_SET_NAME() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_SET_NAME", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_TYPE() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_TYPE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_TYPE_ID() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_TYPE_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Com_Col_UNITPRICE() As String
-            Get
-                Return ResourceManager.GetString("Com_Col_UNITPRICE", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property comfirm() As String
             Get
                 Return ResourceManager.GetString("comfirm", resourceCulture)
@@ -4576,12 +4498,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property dai() As String
             Get
                 Return ResourceManager.GetString("dai", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property daiiti_comma() As String
-            Get
-                Return ResourceManager.GetString("daiiti_comma", resourceCulture)
             End Get
         End Property
 
@@ -6016,12 +5932,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property E() As String
             Get
                 Return ResourceManager.GetString("E", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property E022() As String
-            Get
-                Return ResourceManager.GetString("E022", resourceCulture)
             End Get
         End Property
 
@@ -7747,12 +7657,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property ErrorText() As String
-            Get
-                Return ResourceManager.GetString("ErrorText", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property erx() As String
             Get
                 Return ResourceManager.GetString("erx", resourceCulture)
@@ -9457,72 +9361,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property fMessage_E_K_SelGrid() As String
-            Get
-                Return ResourceManager.GetString("fMessage_E_K_SelGrid", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_E_K_SelGrid1() As String
-            Get
-                Return ResourceManager.GetString("fMessage_E_K_SelGrid1", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_E_T_Confirmation() As String
-            Get
-                Return ResourceManager.GetString("fMessage_E_T_Confirmation", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_E_T_Selection() As String
-            Get
-                Return ResourceManager.GetString("fMessage_E_T_Selection", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_I_K_Delete() As String
-            Get
-                Return ResourceManager.GetString("fMessage_I_K_Delete", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_I_K_Insert() As String
-            Get
-                Return ResourceManager.GetString("fMessage_I_K_Insert", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_I_K_Update() As String
-            Get
-                Return ResourceManager.GetString("fMessage_I_K_Update", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_Q_K_Cancel() As String
-            Get
-                Return ResourceManager.GetString("fMessage_Q_K_Cancel", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_Q_K_Commit() As String
-            Get
-                Return ResourceManager.GetString("fMessage_Q_K_Commit", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_Q_T_Commit() As String
-            Get
-                Return ResourceManager.GetString("fMessage_Q_T_Commit", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property fMessage_Q_T_Confirmation() As String
-            Get
-                Return ResourceManager.GetString("fMessage_Q_T_Confirmation", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property fmr() As String
             Get
                 Return ResourceManager.GetString("fmr", resourceCulture)
@@ -9628,12 +9466,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property FontName3() As String
             Get
                 Return ResourceManager.GetString("FontName3", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property FORM_TITLE_cfm() As String
-            Get
-                Return ResourceManager.GetString("FORM_TITLE_cfm", resourceCulture)
             End Get
         End Property
 
@@ -11119,18 +10951,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Grid_Col_SET_ID() As String
-            Get
-                Return ResourceManager.GetString("Grid_Col_SET_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Grid_Col_SET_NAME() As String
-            Get
-                Return ResourceManager.GetString("Grid_Col_SET_NAME", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property GRID_COLUMN_NOTHING_CHECKBOX() As String
             Get
                 Return ResourceManager.GetString("GRID_COLUMN_NOTHING_CHECKBOX", resourceCulture)
@@ -12274,12 +12094,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property hnp() As String
             Get
                 Return ResourceManager.GetString("hnp", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property hosoku_1() As String
-            Get
-                Return ResourceManager.GetString("hosoku_1", resourceCulture)
             End Get
         End Property
 
@@ -14329,18 +14143,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property InsPlanAlert() As String
-            Get
-                Return ResourceManager.GetString("InsPlanAlert", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property InsPlanAlertTitle() As String
-            Get
-                Return ResourceManager.GetString("InsPlanAlertTitle", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property IntegerValueFormat() As String
             Get
                 Return ResourceManager.GetString("IntegerValueFormat", resourceCulture)
@@ -15853,72 +15655,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property jissi_hosoku_0() As String
-            Get
-                Return ResourceManager.GetString("jissi_hosoku_0", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_hosoku_1() As String
-            Get
-                Return ResourceManager.GetString("jissi_hosoku_1", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_hosoku_2() As String
-            Get
-                Return ResourceManager.GetString("jissi_hosoku_2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_type_0() As String
-            Get
-                Return ResourceManager.GetString("jissi_type_0", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_type_1() As String
-            Get
-                Return ResourceManager.GetString("jissi_type_1", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_type_2() As String
-            Get
-                Return ResourceManager.GetString("jissi_type_2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_type_3() As String
-            Get
-                Return ResourceManager.GetString("jissi_type_3", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_type_4() As String
-            Get
-                Return ResourceManager.GetString("jissi_type_4", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_type_5() As String
-            Get
-                Return ResourceManager.GetString("jissi_type_5", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_yobi_1() As String
-            Get
-                Return ResourceManager.GetString("jissi_yobi_1", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property jissi_yobi_2() As String
-            Get
-                Return ResourceManager.GetString("jissi_yobi_2", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property jng() As String
             Get
                 Return ResourceManager.GetString("jng", resourceCulture)
@@ -17071,12 +16807,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property kakunin_hors() As String
-            Get
-                Return ResourceManager.GetString("kakunin_hors", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property kal() As String
             Get
                 Return ResourceManager.GetString("kal", resourceCulture)
@@ -17569,18 +17299,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE2() As String
-            Get
-                Return ResourceManager.GetString("KENSA_TYPICAL_TITLE2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE3() As String
-            Get
-                Return ResourceManager.GetString("KENSA_TYPICAL_TITLE3", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property KensaTypeCode_NumericTypeCdNo() As String
             Get
                 Return ResourceManager.GetString("KensaTypeCode_NumericTypeCdNo", resourceCulture)
@@ -17743,12 +17461,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property kyoken_hensh_er() As String
-            Get
-                Return ResourceManager.GetString("kyoken_hensh_er", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property Kyoken_INS_W_MST_W() As String
             Get
                 Return ResourceManager.GetString("Kyoken_INS_W_MST_W", resourceCulture)
@@ -17866,48 +17578,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property Kyoken_W_TOUROKU() As String
             Get
                 Return ResourceManager.GetString("Kyoken_W_TOUROKU", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_ButtonTextAdd() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_ButtonTextAdd", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_ButtonTextUpdate() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_ButtonTextUpdate", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_dtClmCode() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_dtClmCode", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_dtClmManufacturer() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_dtClmManufacturer", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_dtClmRepairOrderCount() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_dtClmRepairOrderCount", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_frmTitleAdd() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_frmTitleAdd", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property KyokenMakerAddEdit_frmTitleEdit() As String
-            Get
-                Return ResourceManager.GetString("KyokenMakerAddEdit_frmTitleEdit", resourceCulture)
             End Get
         End Property
 
@@ -18100,12 +17770,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property m() As String
             Get
                 Return ResourceManager.GetString("m", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property M1630_040_TITLE() As String
-            Get
-                Return ResourceManager.GetString("M1630_040_TITLE", resourceCulture)
             End Get
         End Property
 
@@ -19375,18 +19039,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property msg_Q_K_DELETE() As String
-            Get
-                Return ResourceManager.GetString("msg_Q_K_DELETE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property msg_Q_T_DELETE() As String
-            Get
-                Return ResourceManager.GetString("msg_Q_T_DELETE", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property MSG_QUOTE_SUFFIX() As String
             Get
                 Return ResourceManager.GetString("MSG_QUOTE_SUFFIX", resourceCulture)
@@ -19702,30 +19354,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property NAME_QUOTE() As String
             Get
                 Return ResourceManager.GetString("NAME_QUOTE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property NekoKensaCo_Const_Henkou() As String
-            Get
-                Return ResourceManager.GetString("NekoKensaCo_Const_Henkou", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property NekoKensaCo_Const_Henshu() As String
-            Get
-                Return ResourceManager.GetString("NekoKensaCo_Const_Henshu", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property NekoKensaCo_Const_ShinkiTouroku() As String
-            Get
-                Return ResourceManager.GetString("NekoKensaCo_Const_ShinkiTouroku", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property NekoKensaCo_Const_Touroku() As String
-            Get
-                Return ResourceManager.GetString("NekoKensaCo_Const_Touroku", resourceCulture)
             End Get
         End Property
 
@@ -20155,24 +19783,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property P_BTN_BLANK() As String
-            Get
-                Return ResourceManager.GetString("P_BTN_BLANK", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property P_BTN_CANCEL() As String
-            Get
-                Return ResourceManager.GetString("P_BTN_CANCEL", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property P_BTN_OK() As String
-            Get
-                Return ResourceManager.GetString("P_BTN_OK", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property P_DB_不良検査会社_コメント() As String
             Get
                 Return ResourceManager.GetString("P_DB_不良検査会社_コメント", resourceCulture)
@@ -20194,12 +19804,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property P_DB_比較無視フィールド_管理値() As String
             Get
                 Return ResourceManager.GetString("P_DB_比較無視フィールド_管理値", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property P_FONT_NAME() As String
-            Get
-                Return ResourceManager.GetString("P_FONT_NAME", resourceCulture)
             End Get
         End Property
 
@@ -20260,72 +19864,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property PCK7CommonName() As String
             Get
                 Return ResourceManager.GetString("PCK7CommonName", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_addEditMaker() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_addEditMaker", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_btn_ok() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_btn_ok", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_button1() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_button1", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_buttonCancel() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_buttonCancel", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_buttonCancel2() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_buttonCancel2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_buttonOK() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_buttonOK", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_fontName() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_fontName", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_maker() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_maker", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_Manufacture() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_Manufacture", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_tbx_maker() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_tbx_maker", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PCKLibDB_term_of_payment() As String
-            Get
-                Return ResourceManager.GetString("PCKLibDB_term_of_payment", resourceCulture)
             End Get
         End Property
 
@@ -20767,12 +20305,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property powerDisp() As String
-            Get
-                Return ResourceManager.GetString("powerDisp", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property PrescriptionCaption() As String
             Get
                 Return ResourceManager.GetString("PrescriptionCaption", resourceCulture)
@@ -20935,78 +20467,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Pub_Msg_MSG_ADD_COMPLETE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_ADD_COMPLETE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_DEL_CONFIRM() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_DEL_CONFIRM", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_DEL_TILE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_DEL_TILE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_DELETE_COMPLETE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_DELETE_COMPLETE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_EDIT_COMPLETE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_EDIT_COMPLETE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_ERR_UPDATE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_ERR_UPDATE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_NOSELECT_DELETE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_NOSELECT_DELETE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_QUESITON012() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_QUESITON012", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_RETURN_NOSAVE() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_RETURN_NOSAVE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_TITLE_CONFIRM() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_TITLE_CONFIRM", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_TITLE_DEFAULT() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_TITLE_DEFAULT", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Pub_Msg_MSG_TITLE_ERROR() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg_MSG_TITLE_ERROR", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property pub_spec_code() As String
             Get
                 Return ResourceManager.GetString("pub_spec_code", resourceCulture)
@@ -21058,24 +20518,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property PvntAbtData_Value2() As String
             Get
                 Return ResourceManager.GetString("PvntAbtData_Value2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PvntKyokenDisp() As String
-            Get
-                Return ResourceManager.GetString("PvntKyokenDisp", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PvntKyokenTourokU_() As String
-            Get
-                Return ResourceManager.GetString("PvntKyokenTourokU_", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PvntKyokenTourokU_2() As String
-            Get
-                Return ResourceManager.GetString("PvntKyokenTourokU_2", resourceCulture)
             End Get
         End Property
 
@@ -21883,246 +21325,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property smCLM_CAT_ACID_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_CAT_ACID_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_CAT_ACID_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_CAT_ACID_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_CAT_GLUC_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_CAT_GLUC_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_CAT_GLUC_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_CAT_GLUC_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_CAT_PLAIN_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_CAT_PLAIN_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_CAT_PLAIN_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_CAT_PLAIN_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DISPLAY_DIGIT() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DISPLAY_DIGIT", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DISPLAY_NO() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DISPLAY_NO", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DOG_ACID_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DOG_ACID_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DOG_ACID_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DOG_ACID_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DOG_GLUC_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DOG_GLUC_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DOG_GLUC_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DOG_GLUC_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DOG_PLAIN_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DOG_PLAIN_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_DOG_PLAIN_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_DOG_PLAIN_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_EXAM_USER_DISPLAY() As String
-            Get
-                Return ResourceManager.GetString("smCLM_EXAM_USER_DISPLAY", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_EXAM_USER_TITLE() As String
-            Get
-                Return ResourceManager.GetString("smCLM_EXAM_USER_TITLE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_ITEM_CODE() As String
-            Get
-                Return ResourceManager.GetString("smCLM_ITEM_CODE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_KENSA_ITEM_NAME() As String
-            Get
-                Return ResourceManager.GetString("smCLM_KENSA_ITEM_NAME", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_KENSA_SUB_ITEM_NAME() As String
-            Get
-                Return ResourceManager.GetString("smCLM_KENSA_SUB_ITEM_NAME", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER1_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER1_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER1_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER1_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER2() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER2_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER2_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER2_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER2_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER3() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER3", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER3_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER3_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER3_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER3_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER4() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER4", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER4_MAX() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER4_MAX", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_TYPICAL_USER4_MIN() As String
-            Get
-                Return ResourceManager.GetString("smCLM_TYPICAL_USER4_MIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCLM_UNIT() As String
-            Get
-                Return ResourceManager.GetString("smCLM_UNIT", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smCOL_ITEM_CODE() As String
-            Get
-                Return ResourceManager.GetString("smCOL_ITEM_CODE", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smIsNot() As String
-            Get
-                Return ResourceManager.GetString("smIsNot", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smMsgQUpdate() As String
-            Get
-                Return ResourceManager.GetString("smMsgQUpdate", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smSTR_COMPLETE_ADD_SUCCESS() As String
-            Get
-                Return ResourceManager.GetString("smSTR_COMPLETE_ADD_SUCCESS", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smSTR_COMPLETE_UPDATE_SUCCESS() As String
-            Get
-                Return ResourceManager.GetString("smSTR_COMPLETE_UPDATE_SUCCESS", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smSTR_CONFIRM() As String
-            Get
-                Return ResourceManager.GetString("smSTR_CONFIRM", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smSTR_RANGE_ERROR() As String
-            Get
-                Return ResourceManager.GetString("smSTR_RANGE_ERROR", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smWHERE_DISPLAY_NO() As String
-            Get
-                Return ResourceManager.GetString("smWHERE_DISPLAY_NO", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property smWHERE_ITEM_CODE() As String
-            Get
-                Return ResourceManager.GetString("smWHERE_ITEM_CODE", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property SoftWareName() As String
             Get
                 Return ResourceManager.GetString("SoftWareName", resourceCulture)
@@ -22393,12 +21595,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Str_And() As String
-            Get
-                Return ResourceManager.GetString("Str_And", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property Str_Asterisk() As String
             Get
                 Return ResourceManager.GetString("Str_Asterisk", resourceCulture)
@@ -22408,12 +21604,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property str_cancel() As String
             Get
                 Return ResourceManager.GetString("str_cancel", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Comma() As String
-            Get
-                Return ResourceManager.GetString("Str_Comma", resourceCulture)
             End Get
         End Property
 
@@ -22429,75 +21619,15 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Str_DelEnd() As String
-            Get
-                Return ResourceManager.GetString("Str_DelEnd", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property STR_DELIM() As String
             Get
                 Return ResourceManager.GetString("STR_DELIM", resourceCulture)
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Str_DetailCol2() As String
-            Get
-                Return ResourceManager.GetString("Str_DetailCol2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_DetailCol3() As String
-            Get
-                Return ResourceManager.GetString("Str_DetailCol3", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_DetailCol4() As String
-            Get
-                Return ResourceManager.GetString("Str_DetailCol4", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property str_Disable() As String
             Get
                 Return ResourceManager.GetString("str_Disable", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Double() As String
-            Get
-                Return ResourceManager.GetString("Str_Double", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_EOL() As String
-            Get
-                Return ResourceManager.GetString("Str_EOL", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Equal() As String
-            Get
-                Return ResourceManager.GetString("Str_Equal", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_From() As String
-            Get
-                Return ResourceManager.GetString("Str_From", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_InsTbl() As String
-            Get
-                Return ResourceManager.GetString("Str_InsTbl", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_LAngle() As String
-            Get
-                Return ResourceManager.GetString("Str_LAngle", resourceCulture)
             End Get
         End Property
 
@@ -22519,33 +21649,9 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Str_Null() As String
-            Get
-                Return ResourceManager.GetString("Str_Null", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property str_ok() As String
             Get
                 Return ResourceManager.GetString("str_ok", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_OrderBy() As String
-            Get
-                Return ResourceManager.GetString("Str_OrderBy", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_RAngle() As String
-            Get
-                Return ResourceManager.GetString("Str_RAngle", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Select() As String
-            Get
-                Return ResourceManager.GetString("Str_Select", resourceCulture)
             End Get
         End Property
 
@@ -22555,57 +21661,9 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Str_SET_ID() As String
-            Get
-                Return ResourceManager.GetString("Str_SET_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_sp() As String
-            Get
-                Return ResourceManager.GetString("Str_sp", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_SQuart() As String
-            Get
-                Return ResourceManager.GetString("Str_SQuart", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property str_use() As String
             Get
                 Return ResourceManager.GetString("str_use", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_ValNext() As String
-            Get
-                Return ResourceManager.GetString("Str_ValNext", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_ValSep() As String
-            Get
-                Return ResourceManager.GetString("Str_ValSep", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Values() As String
-            Get
-                Return ResourceManager.GetString("Str_Values", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Where() As String
-            Get
-                Return ResourceManager.GetString("Str_Where", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Where_SET_ID() As String
-            Get
-                Return ResourceManager.GetString("Str_Where_SET_ID", resourceCulture)
             End Get
         End Property
 
@@ -23002,18 +22060,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property symSQL_eq() As String
             Get
                 Return ResourceManager.GetString("symSQL_eq", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property sys_common_ab_title() As String
-            Get
-                Return ResourceManager.GetString("sys_common_ab_title", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property sys_common_kyoken_title() As String
-            Get
-                Return ResourceManager.GetString("sys_common_kyoken_title", resourceCulture)
             End Get
         End Property
 
@@ -23833,12 +22879,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property WHERE_type_2() As String
-            Get
-                Return ResourceManager.GetString("WHERE_type_2", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property WhereIdIn() As String
             Get
                 Return ResourceManager.GetString("WhereIdIn", resourceCulture)
@@ -23920,18 +22960,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property yboScor() As String
             Get
                 Return ResourceManager.GetString("yboScor", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property yobi_1() As String
-            Get
-                Return ResourceManager.GetString("yobi_1", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property yobi_2() As String
-            Get
-                Return ResourceManager.GetString("yobi_2", resourceCulture)
             End Get
         End Property
 
