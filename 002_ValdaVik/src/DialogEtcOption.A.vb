@@ -1,4 +1,6 @@
-' DialogEtcOption: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogEtcOption: names its pieces use and none declares: the option text's section, key and value words, the
+' folders it makes, the confirmation's title; the confirmation message (MST0301) is the hidden table W.ap, the
+' connection W.ad.W.
 Partial Class DialogEtcOption
 
     Private NotInheritable Class MsgOpMst
@@ -12,92 +14,92 @@ Partial Class DialogEtcOption
     Private NotInheritable Class MsgTitle
         Friend Shared ReadOnly Property CONFIRM() As String
             Get
-                Return Global.W.ap.CONFIRM()
+                Return "確認"
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property CONST_PC() As String
         Get
-            Return Global.W.ap.CONST_PC()
+            Return "%PC%"
         End Get
     End Property
 
     Private Shared ReadOnly Property EXCEL_FORMAT_JYUDO_FOLDER() As String
         Get
-            Return Global.W.ap.EXCEL_FORMAT_JYUDO_FOLDER()
+            Return "ExcelJyudo"
         End Get
     End Property
 
     Private Shared ReadOnly Property EXCEL_FORMAT_JYUDO_PARAM() As String
         Get
-            Return Global.W.ap.EXCEL_FORMAT_JYUDO_PARAM()
+            Return "[EXCEL_FORMAT_JYUDO]"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfleftpick() As String
         Get
-            Return Global.W.ap.INI_EXCEL_IP_FORMAT_bemfleftpick()
+            Return "bemfleftpick"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfleftpick_hem() As String
         Get
-            Return Global.W.ap.INI_EXCEL_IP_FORMAT_bemfleftpick_hem()
+            Return "bemfleftpick_hem"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfrightpick() As String
         Get
-            Return Global.W.ap.INI_EXCEL_IP_FORMAT_bemfrightpick()
+            Return "bemfrightpick"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfrightpick_hem() As String
         Get
-            Return Global.W.ap.INI_EXCEL_IP_FORMAT_bemfrightpick_hem()
+            Return "bemfrightpick_hem"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_EXEL_IP_FORMAT() As String
         Get
-            Return Global.W.ap.INI_EXEL_IP_FORMAT()
+            Return "EXCEL_FORMAT"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_EXEL_IP_FORMAT_PARAM() As String
         Get
-            Return Global.W.ap.INI_EXEL_IP_FORMAT_PARAM()
+            Return "EXCEL_PARAM"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_TAG_TITLE_COMMENT() As String
         Get
-            Return Global.W.ap.INI_TAG_TITLE_COMMENT()
+            Return ";"
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_TAG_TITLE_SECTION_BEGIN() As String
         Get
-            Return Global.W.ap.INI_TAG_TITLE_SECTION_BEGIN()
+            Return "["
         End Get
     End Property
 
     Private Shared ReadOnly Property INI_VAL_BLANK() As String
         Get
-            Return Global.W.ap.INI_VAL_BLANK()
+            Return """"""
         End Get
     End Property
 
     Private Shared ReadOnly Property SET_PARAM_IPFORMAT_DEFAULT_PATH() As String
         Get
-            Return Global.W.ap.SET_PARAM_IPFORMAT_DEFAULT_PATH()
+            Return "ExcelIPFormat"
         End Get
     End Property
 
     Private Shared ReadOnly Property VB_EQUALITY() As String
         Get
-            Return Global.W.ap.VB_EQUALITY()
+            Return "="
         End Get
     End Property
 

@@ -103,29 +103,38 @@ Public Class GeneralMasterTests
     End Sub
 
     <Fact>
-    Public Sub Etc_Option_SavesTheOptionText()
+    Public Sub Etc_Option_SavesTheOptionText_AndMakesTheExcelFolder()
         Sql("DELETE FROM MST_SYSTEM")
         Sql("INSERT INTO MST_SYSTEM (etc_option) VALUES (N'[A]')")
+        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "excel-" & Guid.NewGuid().ToString("N"))
+        Dim text As String = "[A]" & vbCrLf & "B=it's" & vbCrLf & "[IP_FORMAT_CHECK]" & vbCrLf & "EXCEL_FORMAT=bemfrightpick" & vbCrLf
         Dim shown As String = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            Dim result As DialogResult = DialogResult.None
             d.On(Of ValdaVik.FormEtc)(Sub(f)
                                            Press(f, "btn_option")
                                            Press(f, "btn_close")
                                        End Sub)
             d.On(Of ValdaVik.DialogEtcOption)(Sub(f)
                                                    shown = String.Join("|", Box(Of TextBox)(f, "tbx_ini").Text, f.Name, f.Text, Box(Of Button)(f, "btn_ok").Text, Box(Of Button)(f, "btn_cancel").Text)
-                                                   Box(Of TextBox)(f, "tbx_ini").Text = "[A]" & vbCrLf & "B=it's"
+                                                   ' The check section names the analysis but not its folder: refused.
+                                                   Box(Of TextBox)(f, "tbx_ini").Text = text
+                                                   Press(f, "btn_ok")
+                                                   Box(Of TextBox)(f, "tbx_ini").Text = text & "EXCEL_PARAM=""" & folder & """" & vbCrLf & "[IP_FORMAT]" & vbCrLf & "EXCEL_FORMAT=bemfrightpick" & vbCrLf & "EXCEL_PARAM=" & folder
                                                    d.Answers.Enqueue(DialogResult.OK)
                                                    Press(f, "btn_ok")
+                                                   result = f.DialogResult
                                                End Sub)
             d.RunHandler(main, "btn_Etc6_Click")
-            ' Saved; then the folder step looks for its section by a name that is hidden text
-            ' (W.ap.EXCEL_FORMAT_JYUDO_PARAM) and stops there, leaving the dialog open.
-            Assert.Contains("GetExcelFormatJuyodo", DirectCast(d.Errors.Single(), ArgumentNullException).StackTrace)
+            Assert.Empty(d.Errors)
+            Assert.StartsWith("MessageBoxForm|EXCEL解析処理|EXCEL解析処理のパラメータが設定されていません。", d.Messages(0))
+            Assert.Equal(DialogResult.OK, result)
         End Using
         ' The dialog has no title bar: no caption and no control box.
         Assert.Equal("[A]|DialogEtcOption||OK|キャンセル", shown)
-        Assert.Equal("[A]" & vbCrLf & "B=it's", Value("SELECT etc_option FROM MST_SYSTEM"))
+        Assert.StartsWith("[A]" & vbCrLf & "B=it's" & vbCrLf, CStr(Value("SELECT etc_option FROM MST_SYSTEM")))
+        Assert.True(System.IO.Directory.Exists(folder))
+        System.IO.Directory.Delete(folder)
     End Sub
 
     <Fact>

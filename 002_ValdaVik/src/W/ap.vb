@@ -3739,12 +3739,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property CONFIRM() As String
-            Get
-                Return ResourceManager.GetString("CONFIRM", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property CONFIRM1() As String
             Get
                 Return ResourceManager.GetString("CONFIRM1", resourceCulture)
@@ -3826,12 +3820,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property CONS_FORM_TITLE_POSTFIX_EDIT() As String
             Get
                 Return ResourceManager.GetString("CONS_FORM_TITLE_POSTFIX_EDIT", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property CONST_PC() As String
-            Get
-                Return ResourceManager.GetString("CONST_PC", resourceCulture)
             End Get
         End Property
 
@@ -7936,18 +7924,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property exc() As String
             Get
                 Return ResourceManager.GetString("exc", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property EXCEL_FORMAT_JYUDO_FOLDER() As String
-            Get
-                Return ResourceManager.GetString("EXCEL_FORMAT_JYUDO_FOLDER", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property EXCEL_FORMAT_JYUDO_PARAM() As String
-            Get
-                Return ResourceManager.GetString("EXCEL_FORMAT_JYUDO_PARAM", resourceCulture)
             End Get
         End Property
 
@@ -13792,60 +13768,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property info_warn() As String
             Get
                 Return ResourceManager.GetString("info_warn", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfleftpick() As String
-            Get
-                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfleftpick", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfleftpick_hem() As String
-            Get
-                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfleftpick_hem", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfrightpick() As String
-            Get
-                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfrightpick", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfrightpick_hem() As String
-            Get
-                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfrightpick_hem", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_EXEL_IP_FORMAT() As String
-            Get
-                Return ResourceManager.GetString("INI_EXEL_IP_FORMAT", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_EXEL_IP_FORMAT_PARAM() As String
-            Get
-                Return ResourceManager.GetString("INI_EXEL_IP_FORMAT_PARAM", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_TAG_TITLE_COMMENT() As String
-            Get
-                Return ResourceManager.GetString("INI_TAG_TITLE_COMMENT", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_TAG_TITLE_SECTION_BEGIN() As String
-            Get
-                Return ResourceManager.GetString("INI_TAG_TITLE_SECTION_BEGIN", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property INI_VAL_BLANK() As String
-            Get
-                Return ResourceManager.GetString("INI_VAL_BLANK", resourceCulture)
             End Get
         End Property
 
@@ -21229,12 +21151,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property SET_PARAM_IPFORMAT_DEFAULT_PATH() As String
-            Get
-                Return ResourceManager.GetString("SET_PARAM_IPFORMAT_DEFAULT_PATH", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property SET_SPEC_CATEGORY_ID() As String
             Get
                 Return ResourceManager.GetString("SET_SPEC_CATEGORY_ID", resourceCulture)
@@ -22792,12 +22708,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property ValuesClause() As String
             Get
                 Return ResourceManager.GetString("ValuesClause", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property VB_EQUALITY() As String
-            Get
-                Return ResourceManager.GetString("VB_EQUALITY", resourceCulture)
             End Get
         End Property
 
