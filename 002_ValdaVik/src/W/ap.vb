@@ -3643,6 +3643,84 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Com_Col_CATEGORY_NAME() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_CATEGORY_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_ITEM() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_ITEM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_ITEM_ID() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_ITEM_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_PRCCLSS_ID() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_PRCCLSS_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_PRCITM_ID() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_PRCITM_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_RYOFIN_DATE() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_RYOFIN_DATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_RYOSTA_DATE() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_RYOSTA_DATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_RYOSTA_ID() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_RYOSTA_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_SET_ID() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_SET_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_SET_NAME() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_SET_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_TYPE() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_TYPE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_TYPE_ID() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_TYPE_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Com_Col_UNITPRICE() As String
+            Get
+                Return ResourceManager.GetString("Com_Col_UNITPRICE", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property comfirm() As String
             Get
                 Return ResourceManager.GetString("comfirm", resourceCulture)
@@ -3739,6 +3817,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property CONFIRM() As String
+            Get
+                Return ResourceManager.GetString("CONFIRM", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property CONFIRM1() As String
             Get
                 Return ResourceManager.GetString("CONFIRM1", resourceCulture)
@@ -3820,6 +3904,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property CONS_FORM_TITLE_POSTFIX_EDIT() As String
             Get
                 Return ResourceManager.GetString("CONS_FORM_TITLE_POSTFIX_EDIT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property CONST_PC() As String
+            Get
+                Return ResourceManager.GetString("CONST_PC", resourceCulture)
             End Get
         End Property
 
@@ -4486,6 +4576,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property dai() As String
             Get
                 Return ResourceManager.GetString("dai", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property daiiti_comma() As String
+            Get
+                Return ResourceManager.GetString("daiiti_comma", resourceCulture)
             End Get
         End Property
 
@@ -5920,6 +6016,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property E() As String
             Get
                 Return ResourceManager.GetString("E", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property E022() As String
+            Get
+                Return ResourceManager.GetString("E022", resourceCulture)
             End Get
         End Property
 
@@ -7645,6 +7747,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property ErrorText() As String
+            Get
+                Return ResourceManager.GetString("ErrorText", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property erx() As String
             Get
                 Return ResourceManager.GetString("erx", resourceCulture)
@@ -7924,6 +8032,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property exc() As String
             Get
                 Return ResourceManager.GetString("exc", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EXCEL_FORMAT_JYUDO_FOLDER() As String
+            Get
+                Return ResourceManager.GetString("EXCEL_FORMAT_JYUDO_FOLDER", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property EXCEL_FORMAT_JYUDO_PARAM() As String
+            Get
+                Return ResourceManager.GetString("EXCEL_FORMAT_JYUDO_PARAM", resourceCulture)
             End Get
         End Property
 
@@ -9337,6 +9457,72 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property fMessage_E_K_SelGrid() As String
+            Get
+                Return ResourceManager.GetString("fMessage_E_K_SelGrid", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_E_K_SelGrid1() As String
+            Get
+                Return ResourceManager.GetString("fMessage_E_K_SelGrid1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_E_T_Confirmation() As String
+            Get
+                Return ResourceManager.GetString("fMessage_E_T_Confirmation", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_E_T_Selection() As String
+            Get
+                Return ResourceManager.GetString("fMessage_E_T_Selection", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_I_K_Delete() As String
+            Get
+                Return ResourceManager.GetString("fMessage_I_K_Delete", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_I_K_Insert() As String
+            Get
+                Return ResourceManager.GetString("fMessage_I_K_Insert", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_I_K_Update() As String
+            Get
+                Return ResourceManager.GetString("fMessage_I_K_Update", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_Q_K_Cancel() As String
+            Get
+                Return ResourceManager.GetString("fMessage_Q_K_Cancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_Q_K_Commit() As String
+            Get
+                Return ResourceManager.GetString("fMessage_Q_K_Commit", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_Q_T_Commit() As String
+            Get
+                Return ResourceManager.GetString("fMessage_Q_T_Commit", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property fMessage_Q_T_Confirmation() As String
+            Get
+                Return ResourceManager.GetString("fMessage_Q_T_Confirmation", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property fmr() As String
             Get
                 Return ResourceManager.GetString("fmr", resourceCulture)
@@ -9442,6 +9628,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property FontName3() As String
             Get
                 Return ResourceManager.GetString("FontName3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property FORM_TITLE_cfm() As String
+            Get
+                Return ResourceManager.GetString("FORM_TITLE_cfm", resourceCulture)
             End Get
         End Property
 
@@ -10927,6 +11119,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Grid_Col_SET_ID() As String
+            Get
+                Return ResourceManager.GetString("Grid_Col_SET_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Grid_Col_SET_NAME() As String
+            Get
+                Return ResourceManager.GetString("Grid_Col_SET_NAME", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property GRID_COLUMN_NOTHING_CHECKBOX() As String
             Get
                 Return ResourceManager.GetString("GRID_COLUMN_NOTHING_CHECKBOX", resourceCulture)
@@ -12070,6 +12274,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property hnp() As String
             Get
                 Return ResourceManager.GetString("hnp", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property hosoku_1() As String
+            Get
+                Return ResourceManager.GetString("hosoku_1", resourceCulture)
             End Get
         End Property
 
@@ -13771,6 +13981,60 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfleftpick() As String
+            Get
+                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfleftpick", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfleftpick_hem() As String
+            Get
+                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfleftpick_hem", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfrightpick() As String
+            Get
+                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfrightpick", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_EXCEL_IP_FORMAT_bemfrightpick_hem() As String
+            Get
+                Return ResourceManager.GetString("INI_EXCEL_IP_FORMAT_bemfrightpick_hem", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_EXEL_IP_FORMAT() As String
+            Get
+                Return ResourceManager.GetString("INI_EXEL_IP_FORMAT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_EXEL_IP_FORMAT_PARAM() As String
+            Get
+                Return ResourceManager.GetString("INI_EXEL_IP_FORMAT_PARAM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_TAG_TITLE_COMMENT() As String
+            Get
+                Return ResourceManager.GetString("INI_TAG_TITLE_COMMENT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_TAG_TITLE_SECTION_BEGIN() As String
+            Get
+                Return ResourceManager.GetString("INI_TAG_TITLE_SECTION_BEGIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property INI_VAL_BLANK() As String
+            Get
+                Return ResourceManager.GetString("INI_VAL_BLANK", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property INNER_JOIN() As String
             Get
                 Return ResourceManager.GetString("INNER_JOIN", resourceCulture)
@@ -14062,6 +14326,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property InsertNewRowString() As String
             Get
                 Return ResourceManager.GetString("InsertNewRowString", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InsPlanAlert() As String
+            Get
+                Return ResourceManager.GetString("InsPlanAlert", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property InsPlanAlertTitle() As String
+            Get
+                Return ResourceManager.GetString("InsPlanAlertTitle", resourceCulture)
             End Get
         End Property
 
@@ -15577,6 +15853,72 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property jissi_hosoku_0() As String
+            Get
+                Return ResourceManager.GetString("jissi_hosoku_0", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_hosoku_1() As String
+            Get
+                Return ResourceManager.GetString("jissi_hosoku_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_hosoku_2() As String
+            Get
+                Return ResourceManager.GetString("jissi_hosoku_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_type_0() As String
+            Get
+                Return ResourceManager.GetString("jissi_type_0", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_type_1() As String
+            Get
+                Return ResourceManager.GetString("jissi_type_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_type_2() As String
+            Get
+                Return ResourceManager.GetString("jissi_type_2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_type_3() As String
+            Get
+                Return ResourceManager.GetString("jissi_type_3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_type_4() As String
+            Get
+                Return ResourceManager.GetString("jissi_type_4", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_type_5() As String
+            Get
+                Return ResourceManager.GetString("jissi_type_5", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_yobi_1() As String
+            Get
+                Return ResourceManager.GetString("jissi_yobi_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jissi_yobi_2() As String
+            Get
+                Return ResourceManager.GetString("jissi_yobi_2", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property jng() As String
             Get
                 Return ResourceManager.GetString("jng", resourceCulture)
@@ -16729,6 +17071,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property kakunin_hors() As String
+            Get
+                Return ResourceManager.GetString("kakunin_hors", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property kal() As String
             Get
                 Return ResourceManager.GetString("kal", resourceCulture)
@@ -17221,6 +17569,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE2() As String
+            Get
+                Return ResourceManager.GetString("KENSA_TYPICAL_TITLE2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE3() As String
+            Get
+                Return ResourceManager.GetString("KENSA_TYPICAL_TITLE3", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property KensaTypeCode_NumericTypeCdNo() As String
             Get
                 Return ResourceManager.GetString("KensaTypeCode_NumericTypeCdNo", resourceCulture)
@@ -17383,6 +17743,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property kyoken_hensh_er() As String
+            Get
+                Return ResourceManager.GetString("kyoken_hensh_er", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property Kyoken_INS_W_MST_W() As String
             Get
                 Return ResourceManager.GetString("Kyoken_INS_W_MST_W", resourceCulture)
@@ -17500,6 +17866,48 @@ Namespace Global.W
         Friend Shared ReadOnly Property Kyoken_W_TOUROKU() As String
             Get
                 Return ResourceManager.GetString("Kyoken_W_TOUROKU", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_ButtonTextAdd() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_ButtonTextAdd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_ButtonTextUpdate() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_ButtonTextUpdate", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_dtClmCode() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_dtClmCode", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_dtClmManufacturer() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_dtClmManufacturer", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_dtClmRepairOrderCount() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_dtClmRepairOrderCount", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_frmTitleAdd() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_frmTitleAdd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property KyokenMakerAddEdit_frmTitleEdit() As String
+            Get
+                Return ResourceManager.GetString("KyokenMakerAddEdit_frmTitleEdit", resourceCulture)
             End Get
         End Property
 
@@ -17692,6 +18100,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property m() As String
             Get
                 Return ResourceManager.GetString("m", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property M1630_040_TITLE() As String
+            Get
+                Return ResourceManager.GetString("M1630_040_TITLE", resourceCulture)
             End Get
         End Property
 
@@ -18961,6 +19375,18 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property msg_Q_K_DELETE() As String
+            Get
+                Return ResourceManager.GetString("msg_Q_K_DELETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property msg_Q_T_DELETE() As String
+            Get
+                Return ResourceManager.GetString("msg_Q_T_DELETE", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property MSG_QUOTE_SUFFIX() As String
             Get
                 Return ResourceManager.GetString("MSG_QUOTE_SUFFIX", resourceCulture)
@@ -19276,6 +19702,30 @@ Namespace Global.W
         Friend Shared ReadOnly Property NAME_QUOTE() As String
             Get
                 Return ResourceManager.GetString("NAME_QUOTE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_Henkou() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_Henkou", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_Henshu() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_Henshu", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_ShinkiTouroku() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_ShinkiTouroku", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property NekoKensaCo_Const_Touroku() As String
+            Get
+                Return ResourceManager.GetString("NekoKensaCo_Const_Touroku", resourceCulture)
             End Get
         End Property
 
@@ -19705,6 +20155,24 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property P_BTN_BLANK() As String
+            Get
+                Return ResourceManager.GetString("P_BTN_BLANK", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_BTN_CANCEL() As String
+            Get
+                Return ResourceManager.GetString("P_BTN_CANCEL", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_BTN_OK() As String
+            Get
+                Return ResourceManager.GetString("P_BTN_OK", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property P_DB_不良検査会社_コメント() As String
             Get
                 Return ResourceManager.GetString("P_DB_不良検査会社_コメント", resourceCulture)
@@ -19726,6 +20194,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property P_DB_比較無視フィールド_管理値() As String
             Get
                 Return ResourceManager.GetString("P_DB_比較無視フィールド_管理値", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property P_FONT_NAME() As String
+            Get
+                Return ResourceManager.GetString("P_FONT_NAME", resourceCulture)
             End Get
         End Property
 
@@ -19786,6 +20260,72 @@ Namespace Global.W
         Friend Shared ReadOnly Property PCK7CommonName() As String
             Get
                 Return ResourceManager.GetString("PCK7CommonName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_addEditMaker() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_addEditMaker", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_btn_ok() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_btn_ok", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_button1() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_button1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_buttonCancel() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_buttonCancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_buttonCancel2() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_buttonCancel2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_buttonOK() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_buttonOK", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_fontName() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_fontName", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_maker() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_maker", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_Manufacture() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_Manufacture", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_tbx_maker() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_tbx_maker", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PCKLibDB_term_of_payment() As String
+            Get
+                Return ResourceManager.GetString("PCKLibDB_term_of_payment", resourceCulture)
             End Get
         End Property
 
@@ -20227,6 +20767,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property powerDisp() As String
+            Get
+                Return ResourceManager.GetString("powerDisp", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property PrescriptionCaption() As String
             Get
                 Return ResourceManager.GetString("PrescriptionCaption", resourceCulture)
@@ -20389,6 +20935,78 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Pub_Msg_MSG_ADD_COMPLETE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_ADD_COMPLETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_DEL_CONFIRM() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_DEL_CONFIRM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_DEL_TILE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_DEL_TILE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_DELETE_COMPLETE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_DELETE_COMPLETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_EDIT_COMPLETE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_EDIT_COMPLETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_ERR_UPDATE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_ERR_UPDATE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_NOSELECT_DELETE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_NOSELECT_DELETE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_QUESITON012() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_QUESITON012", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_RETURN_NOSAVE() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_RETURN_NOSAVE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_TITLE_CONFIRM() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_TITLE_CONFIRM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_TITLE_DEFAULT() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_TITLE_DEFAULT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Pub_Msg_MSG_TITLE_ERROR() As String
+            Get
+                Return ResourceManager.GetString("Pub_Msg_MSG_TITLE_ERROR", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property pub_spec_code() As String
             Get
                 Return ResourceManager.GetString("pub_spec_code", resourceCulture)
@@ -20440,6 +21058,24 @@ Namespace Global.W
         Friend Shared ReadOnly Property PvntAbtData_Value2() As String
             Get
                 Return ResourceManager.GetString("PvntAbtData_Value2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntKyokenDisp() As String
+            Get
+                Return ResourceManager.GetString("PvntKyokenDisp", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntKyokenTourokU_() As String
+            Get
+                Return ResourceManager.GetString("PvntKyokenTourokU_", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property PvntKyokenTourokU_2() As String
+            Get
+                Return ResourceManager.GetString("PvntKyokenTourokU_2", resourceCulture)
             End Get
         End Property
 
@@ -21151,6 +21787,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property SET_PARAM_IPFORMAT_DEFAULT_PATH() As String
+            Get
+                Return ResourceManager.GetString("SET_PARAM_IPFORMAT_DEFAULT_PATH", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property SET_SPEC_CATEGORY_ID() As String
             Get
                 Return ResourceManager.GetString("SET_SPEC_CATEGORY_ID", resourceCulture)
@@ -21238,6 +21880,246 @@ Namespace Global.W
         Friend Shared ReadOnly Property slash() As String
             Get
                 Return ResourceManager.GetString("slash", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_CAT_ACID_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_CAT_ACID_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_CAT_ACID_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_CAT_ACID_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_CAT_GLUC_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_CAT_GLUC_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_CAT_GLUC_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_CAT_GLUC_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_CAT_PLAIN_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_CAT_PLAIN_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_CAT_PLAIN_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_CAT_PLAIN_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DISPLAY_DIGIT() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DISPLAY_DIGIT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DISPLAY_NO() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DISPLAY_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DOG_ACID_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DOG_ACID_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DOG_ACID_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DOG_ACID_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DOG_GLUC_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DOG_GLUC_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DOG_GLUC_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DOG_GLUC_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DOG_PLAIN_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DOG_PLAIN_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_DOG_PLAIN_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_DOG_PLAIN_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_EXAM_USER_DISPLAY() As String
+            Get
+                Return ResourceManager.GetString("smCLM_EXAM_USER_DISPLAY", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_EXAM_USER_TITLE() As String
+            Get
+                Return ResourceManager.GetString("smCLM_EXAM_USER_TITLE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_ITEM_CODE() As String
+            Get
+                Return ResourceManager.GetString("smCLM_ITEM_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_KENSA_ITEM_NAME() As String
+            Get
+                Return ResourceManager.GetString("smCLM_KENSA_ITEM_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_KENSA_SUB_ITEM_NAME() As String
+            Get
+                Return ResourceManager.GetString("smCLM_KENSA_SUB_ITEM_NAME", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER1_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER1_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER1_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER1_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER2() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER2_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER2_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER2_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER2_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER3() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER3_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER3_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER3_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER3_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER4() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER4", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER4_MAX() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER4_MAX", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_TYPICAL_USER4_MIN() As String
+            Get
+                Return ResourceManager.GetString("smCLM_TYPICAL_USER4_MIN", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCLM_UNIT() As String
+            Get
+                Return ResourceManager.GetString("smCLM_UNIT", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smCOL_ITEM_CODE() As String
+            Get
+                Return ResourceManager.GetString("smCOL_ITEM_CODE", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smIsNot() As String
+            Get
+                Return ResourceManager.GetString("smIsNot", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smMsgQUpdate() As String
+            Get
+                Return ResourceManager.GetString("smMsgQUpdate", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smSTR_COMPLETE_ADD_SUCCESS() As String
+            Get
+                Return ResourceManager.GetString("smSTR_COMPLETE_ADD_SUCCESS", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smSTR_COMPLETE_UPDATE_SUCCESS() As String
+            Get
+                Return ResourceManager.GetString("smSTR_COMPLETE_UPDATE_SUCCESS", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smSTR_CONFIRM() As String
+            Get
+                Return ResourceManager.GetString("smSTR_CONFIRM", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smSTR_RANGE_ERROR() As String
+            Get
+                Return ResourceManager.GetString("smSTR_RANGE_ERROR", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smWHERE_DISPLAY_NO() As String
+            Get
+                Return ResourceManager.GetString("smWHERE_DISPLAY_NO", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property smWHERE_ITEM_CODE() As String
+            Get
+                Return ResourceManager.GetString("smWHERE_ITEM_CODE", resourceCulture)
             End Get
         End Property
 
@@ -21511,6 +22393,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Str_And() As String
+            Get
+                Return ResourceManager.GetString("Str_And", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property Str_Asterisk() As String
             Get
                 Return ResourceManager.GetString("Str_Asterisk", resourceCulture)
@@ -21520,6 +22408,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property str_cancel() As String
             Get
                 Return ResourceManager.GetString("str_cancel", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Comma() As String
+            Get
+                Return ResourceManager.GetString("Str_Comma", resourceCulture)
             End Get
         End Property
 
@@ -21535,15 +22429,75 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Str_DelEnd() As String
+            Get
+                Return ResourceManager.GetString("Str_DelEnd", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property STR_DELIM() As String
             Get
                 Return ResourceManager.GetString("STR_DELIM", resourceCulture)
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Str_DetailCol2() As String
+            Get
+                Return ResourceManager.GetString("Str_DetailCol2", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_DetailCol3() As String
+            Get
+                Return ResourceManager.GetString("Str_DetailCol3", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_DetailCol4() As String
+            Get
+                Return ResourceManager.GetString("Str_DetailCol4", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property str_Disable() As String
             Get
                 Return ResourceManager.GetString("str_Disable", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Double() As String
+            Get
+                Return ResourceManager.GetString("Str_Double", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_EOL() As String
+            Get
+                Return ResourceManager.GetString("Str_EOL", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Equal() As String
+            Get
+                Return ResourceManager.GetString("Str_Equal", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_From() As String
+            Get
+                Return ResourceManager.GetString("Str_From", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_InsTbl() As String
+            Get
+                Return ResourceManager.GetString("Str_InsTbl", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_LAngle() As String
+            Get
+                Return ResourceManager.GetString("Str_LAngle", resourceCulture)
             End Get
         End Property
 
@@ -21565,9 +22519,33 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Str_Null() As String
+            Get
+                Return ResourceManager.GetString("Str_Null", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property str_ok() As String
             Get
                 Return ResourceManager.GetString("str_ok", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_OrderBy() As String
+            Get
+                Return ResourceManager.GetString("Str_OrderBy", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_RAngle() As String
+            Get
+                Return ResourceManager.GetString("Str_RAngle", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Select() As String
+            Get
+                Return ResourceManager.GetString("Str_Select", resourceCulture)
             End Get
         End Property
 
@@ -21577,9 +22555,57 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Str_SET_ID() As String
+            Get
+                Return ResourceManager.GetString("Str_SET_ID", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_sp() As String
+            Get
+                Return ResourceManager.GetString("Str_sp", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_SQuart() As String
+            Get
+                Return ResourceManager.GetString("Str_SQuart", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property str_use() As String
             Get
                 Return ResourceManager.GetString("str_use", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_ValNext() As String
+            Get
+                Return ResourceManager.GetString("Str_ValNext", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_ValSep() As String
+            Get
+                Return ResourceManager.GetString("Str_ValSep", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Values() As String
+            Get
+                Return ResourceManager.GetString("Str_Values", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Where() As String
+            Get
+                Return ResourceManager.GetString("Str_Where", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Str_Where_SET_ID() As String
+            Get
+                Return ResourceManager.GetString("Str_Where_SET_ID", resourceCulture)
             End Get
         End Property
 
@@ -21976,6 +23002,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property symSQL_eq() As String
             Get
                 Return ResourceManager.GetString("symSQL_eq", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property sys_common_ab_title() As String
+            Get
+                Return ResourceManager.GetString("sys_common_ab_title", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property sys_common_kyoken_title() As String
+            Get
+                Return ResourceManager.GetString("sys_common_kyoken_title", resourceCulture)
             End Get
         End Property
 
@@ -22711,6 +23749,12 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property VB_EQUALITY() As String
+            Get
+                Return ResourceManager.GetString("VB_EQUALITY", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property version() As String
             Get
                 Return ResourceManager.GetString("version", resourceCulture)
@@ -22786,6 +23830,12 @@ Namespace Global.W
         Friend Shared ReadOnly Property WarningCaption() As String
             Get
                 Return ResourceManager.GetString("WarningCaption", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property WHERE_type_2() As String
+            Get
+                Return ResourceManager.GetString("WHERE_type_2", resourceCulture)
             End Get
         End Property
 
@@ -22870,6 +23920,18 @@ Namespace Global.W
         Friend Shared ReadOnly Property yboScor() As String
             Get
                 Return ResourceManager.GetString("yboScor", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property yobi_1() As String
+            Get
+                Return ResourceManager.GetString("yobi_1", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property yobi_2() As String
+            Get
+                Return ResourceManager.GetString("yobi_2", resourceCulture)
             End Get
         End Property
 
