@@ -383,8 +383,8 @@ CREATE TABLE MST_SPECSET_DETAIL (
 
 CREATE TABLE MST_RYOKIN (
     RYOSTA_ID int,
-    ITEM_ID int,
-    ITEM nvarchar(100) COLLATE NOCASE,
+    ryokin_no int,
+    ryokin_name nvarchar(100) COLLATE NOCASE,
     RYOSTA_DATE datetime,
     RYOFIN_DATE datetime,
     TYPE int

@@ -4,7 +4,8 @@ Partial Class FormClinicData
     Private NotInheritable Class Letters
         Friend Shared ReadOnly Property master() As String
             Get
-                Return Global.W.ap.master()
+                ' 表名の前に付けるスキーマ (setQuery: SELECT * FROM dbo.MST_LOGO)
+                Return "dbo."
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_name_type() As String

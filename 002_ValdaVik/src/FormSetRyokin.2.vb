@@ -136,12 +136,12 @@ Partial Class FormSetRyokin
             End Property
             Friend Shared ReadOnly Property [ITEM] As String
                 Get
-                    Return "ITEM"
+                    Return "ryokin_name"
                 End Get
             End Property
             Friend Shared ReadOnly Property ITEM_ID As String
                 Get
-                    Return "ITEM_ID"
+                    Return "ryokin_no"
                 End Get
             End Property
             Friend Shared ReadOnly Property PRCCLSS_ID As String

@@ -219,7 +219,7 @@ Public Class FeeMasterTests
     Public Sub SetRyokin_AddSetWithItem_DeleteSet_AndSave()
         Sql("DELETE FROM MST_SPECSET; DELETE FROM MST_SPECSET_DETAIL; DELETE FROM MST_RYOKIN; DELETE FROM MST_RYOKIN_CATEGORY")
         Sql("INSERT INTO MST_RYOKIN_CATEGORY (TYPE_ID, CATEGORY_NAME) VALUES (1, N'診察'), (2, N'予防')")
-        Sql("INSERT INTO MST_RYOKIN (RYOSTA_ID, ITEM_ID, ITEM, TYPE) VALUES (1, 10, N'初診料', 1), (2, 20, N'混合ワクチン', 2)")
+        Sql("INSERT INTO MST_RYOKIN (RYOSTA_ID, ryokin_no, ryokin_name, TYPE) VALUES (1, 10, N'初診料', 1), (2, 20, N'混合ワクチン', 2)")
         Sql("INSERT INTO MST_SPECSET (SET_ID, SET_NAME) VALUES (1, N'初診セット'), (2, N'予防セット')")
         Sql("INSERT INTO MST_SPECSET_DETAIL (SET_ID, PRCCLSS_ID, PRCITM_ID, UNITPRICE) VALUES (1, 1, 10, 1500), (2, 2, 20, 6000)")
         Dim listed As String = Nothing
