@@ -975,7 +975,7 @@ namespace EvviZo
         {
             // Activated, Load and Shown are attached before any field is initialised. None of them
             // fires until the form is shown.
-            Activated += zj;
+            Activated += FormAccount_Activated;
             Load += FormAccount_Load;
             Shown += z3;
 

@@ -915,7 +915,7 @@ namespace EvviZo
             internal static void υ(object form, FormCalendar value)
             {
                 FormAccount owner = (FormAccount)form;
-                FormClosedEventHandler handler = new FormClosedEventHandler(owner.kyd);
+                FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_calendar_close);
                 if (owner.ksh != null)
                 {
                     owner.ksh.FormClosed -= handler;

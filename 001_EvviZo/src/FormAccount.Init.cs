@@ -400,11 +400,11 @@ namespace EvviZo
 			this._GroupBox8 = new System.Windows.Forms.GroupBox();
 			this._lbl_pt = new System.Windows.Forms.Label();
 			this._Timer1 = new System.Windows.Forms.Timer(this.components);
-			this._btn_do_last_diag_anicom_ipet = new System.Windows.Forms.Button();
-			this._btn_do_last_diag2_pf = new System.Windows.Forms.Button();
-			this._btn_do_last_diag1_pf = new System.Windows.Forms.Button();
-			this._btn_attending_default_page1 = new System.Windows.Forms.Button();
-			this._btn_cashier_default = new System.Windows.Forms.Button();
+			this.PhotoButton = new System.Windows.Forms.Button();
+			this.CancelButton2 = new System.Windows.Forms.Button();
+			this.DeleteButton2 = new System.Windows.Forms.Button();
+			this.BottomButton = new System.Windows.Forms.Button();
+			this.ExportButton = new System.Windows.Forms.Button();
 			this._C1SizerLight1 = new C1.Win.C1Sizer.C1SizerLight();
 			this._pnl_DEBUG = new System.Windows.Forms.Panel();
 			this._pnl_subdisplay = new System.Windows.Forms.Panel();
@@ -423,7 +423,7 @@ namespace EvviZo
 			this._lbl_subdisplay_calc_receive = new System.Windows.Forms.Label();
 			this._Label2 = new System.Windows.Forms.Label();
 			this._pnl_multi = new System.Windows.Forms.Panel();
-			this._cbx_multi_auto_print = new System.Windows.Forms.CheckBox();
+			this.ActiveCheckBox2 = new System.Windows.Forms.CheckBox();
 			this._pnl_multi_spec_sheet = new System.Windows.Forms.Panel();
 			this._pnl_multi_ins = new System.Windows.Forms.Panel();
 			this._Label20 = new System.Windows.Forms.Label();
@@ -447,39 +447,39 @@ namespace EvviZo
 			this._pnl_multi_pt = new System.Windows.Forms.Panel();
 			this._GroupBox9 = new System.Windows.Forms.GroupBox();
 			this._lbl_multi_pt = new System.Windows.Forms.Label();
-			this._btn_multi_point = new System.Windows.Forms.Button();
+			this.ClearButton = new System.Windows.Forms.Button();
 			this._btn_multi_dummy = new System.Windows.Forms.Button();
-			this._cbx_multi_userflag2 = new System.Windows.Forms.CheckBox();
-			this._cbx_multi_userflag1 = new System.Windows.Forms.CheckBox();
+			this.BreedCheckBox = new System.Windows.Forms.CheckBox();
+			this.NeuteredCheckBox2 = new System.Windows.Forms.CheckBox();
 			this._lbl_multi_userflag_not_use = new System.Windows.Forms.Label();
-			this._tbx_multi_account_date = new System.Windows.Forms.TextBox();
+			this.NameTextBox = new System.Windows.Forms.TextBox();
 			this._lbl_multi_account_date_cap = new System.Windows.Forms.Label();
-			this._btn_multi_paydate = new System.Windows.Forms.Button();
+			this.NewButton = new System.Windows.Forms.Button();
 			this._Label70 = new System.Windows.Forms.Label();
-			this._btn_multi_pay = new System.Windows.Forms.Button();
+			this.EditButton = new System.Windows.Forms.Button();
 			this._Label71 = new System.Windows.Forms.Label();
-			this._btn_multi_print_specsheet = new System.Windows.Forms.Button();
+			this.CloseButton2 = new System.Windows.Forms.Button();
 			this._pnl_multi_payment_edit = new System.Windows.Forms.Panel();
 			this._Label72 = new System.Windows.Forms.Label();
-			this._lbl_multi_close_paymentedit = new System.Windows.Forms.Label();
+			this.SearchLabel = new System.Windows.Forms.Label();
 			this._gbx_multi_paymentterm = new System.Windows.Forms.GroupBox();
-			this._rbtn_multi_payment_creditcardall = new System.Windows.Forms.RadioButton();
-			this._cbbx_multi_payment_creditcardcorp = new System.Windows.Forms.ComboBox();
-			this._rbtn_multi_payment_cashall = new System.Windows.Forms.RadioButton();
-			this._rbtn_multi_payment_none = new System.Windows.Forms.RadioButton();
+			this.ActionButton05 = new System.Windows.Forms.RadioButton();
+			this.BreedComboBox = new System.Windows.Forms.ComboBox();
+			this.ActionButton06 = new System.Windows.Forms.RadioButton();
+			this.ActionButton07 = new System.Windows.Forms.RadioButton();
 			this._pnl_multi_deposit = new System.Windows.Forms.Panel();
 			this._Label73 = new System.Windows.Forms.Label();
-			this._lbl_multi_open_depositedit = new System.Windows.Forms.Label();
+			this.HelpLabel = new System.Windows.Forms.Label();
 			this._lbl_multi_deposit_apply = new System.Windows.Forms.Label();
 			this._Label74 = new System.Windows.Forms.Label();
 			this._pnl_multi_deposit_edit = new System.Windows.Forms.Panel();
-			this._lbl_multi_close_depositedit = new System.Windows.Forms.Label();
+			this.BackLabel = new System.Windows.Forms.Label();
 			this._Label75 = new System.Windows.Forms.Label();
 			this._gbx_multi_deposit = new System.Windows.Forms.GroupBox();
-			this._rbtn_multi_deposit_payoff = new System.Windows.Forms.RadioButton();
-			this._rbtn_multi_deposit_usepart = new System.Windows.Forms.RadioButton();
-			this._rbtn_multi_deposit_none_use = new System.Windows.Forms.RadioButton();
-			this._tbx_multi_deposit_apply = new System.Windows.Forms.TextBox();
+			this.ActionButton08 = new System.Windows.Forms.RadioButton();
+			this.NoRadioButton = new System.Windows.Forms.RadioButton();
+			this.FormPanel08 = new System.Windows.Forms.RadioButton();
+			this.InputTextBox = new System.Windows.Forms.TextBox();
 			this._lbl_multi_deposit_total = new System.Windows.Forms.Label();
 			this._lbl_multi_deposit_remain = new System.Windows.Forms.Label();
 			this._Label76 = new System.Windows.Forms.Label();
@@ -487,25 +487,25 @@ namespace EvviZo
 			this._Label79 = new System.Windows.Forms.Label();
 			this._pnl_multi_unpaid = new System.Windows.Forms.Panel();
 			this._Label81 = new System.Windows.Forms.Label();
-			this._cbx_multi_unpaid_notpay = new System.Windows.Forms.CheckBox();
+			this.AccountCheckBox1 = new System.Windows.Forms.CheckBox();
 			this._Label83 = new System.Windows.Forms.Label();
 			this._lbl_multi_unpaid_withdrawal = new System.Windows.Forms.Label();
 			this._pnl_multi_payment = new System.Windows.Forms.Panel();
-			this._lbl_multi_payment = new System.Windows.Forms.Label();
-			this._lbl_multi_open_paymentedit = new System.Windows.Forms.Label();
+			this.AccountLabel9 = new System.Windows.Forms.Label();
+			this.AccountLabel10 = new System.Windows.Forms.Label();
 			this._lbl_multi_cap_payment = new System.Windows.Forms.Label();
-			this._lbl_multi_payment_title = new System.Windows.Forms.Label();
+			this.AccountLabel12 = new System.Windows.Forms.Label();
 			this._lbl_multi_payment_creditcardcorp = new System.Windows.Forms.Label();
-			this._btn_multi_next_prev = new System.Windows.Forms.Button();
+			this.AccountButton1 = new System.Windows.Forms.Button();
 			this._pnl_multi_spec_list = new System.Windows.Forms.Panel();
 			this._scrollbar_multi_spec = new System.Windows.Forms.VScrollBar();
-			this._rbtn_pet_multi = new System.Windows.Forms.RadioButton();
+			this.AccountRadioButton1 = new System.Windows.Forms.RadioButton();
 			this._lbl_multi_payment_edit = new System.Windows.Forms.Label();
 			this._lbl_multi_payment_edit_cap = new System.Windows.Forms.Label();
-			this._lbl_open_depositedit = new System.Windows.Forms.Label();
-			this._lbl_close_depositedit = new System.Windows.Forms.Label();
-			this._lbl_open_paymentedit = new System.Windows.Forms.Label();
-			this._lbl_close_paymentedit = new System.Windows.Forms.Label();
+			this.AccountLabel16 = new System.Windows.Forms.Label();
+			this.AccountLabel17 = new System.Windows.Forms.Label();
+			this.AccountLabel18 = new System.Windows.Forms.Label();
+			this.AccountLabel19 = new System.Windows.Forms.Label();
 			this._lbl_multi_payment_info = new System.Windows.Forms.Label();
 			this._pnl_payment_spread1_msg = new System.Windows.Forms.Panel();
 			this._pnl_multi_payment_spread1_msg = new System.Windows.Forms.Panel();
@@ -518,16 +518,16 @@ namespace EvviZo
 			this._gbx_multi_spread1_anicom = new System.Windows.Forms.GroupBox();
 			this._Label86 = new System.Windows.Forms.Label();
 			this._pnl_spec_editing = new System.Windows.Forms.Panel();
-			this._cbbx_specselect_edit_disp = new System.Windows.Forms.ComboBox();
-			this._btn_copy_spec_detail = new System.Windows.Forms.Button();
-			this._tbx_diagnosis1_anicom_ipet_disp = new System.Windows.Forms.TextBox();
-			this._tbx_diagnosis2_anicom_ipet_disp = new System.Windows.Forms.TextBox();
+			this.AccountComboBox1 = new System.Windows.Forms.ComboBox();
+			this.AccountButton2 = new System.Windows.Forms.Button();
+			this.AccountTextBox1 = new System.Windows.Forms.TextBox();
+			this.AccountTextBox2 = new System.Windows.Forms.TextBox();
 			this._lbl_multi_selfreg_print_info = new System.Windows.Forms.Label();
 			this._lbl_selfreg_print_info = new System.Windows.Forms.Label();
-			this._btn_print_specsheet_setting_only = new System.Windows.Forms.Button();
-			this._btn_multi_print_specsheet_setting_only = new System.Windows.Forms.Button();
-			this._btn_print_receipt_withdrawal_setting_only = new System.Windows.Forms.Button();
-			this._pbx_ins_payment_detail = new System.Windows.Forms.PictureBox();
+			this.AccountButton3 = new System.Windows.Forms.Button();
+			this.AccountButton4 = new System.Windows.Forms.Button();
+			this.AccountButton5 = new System.Windows.Forms.Button();
+			this.AccountPictureBox1 = new System.Windows.Forms.PictureBox();
 			this._lbl_disclaimer_specsheet = new System.Windows.Forms.Label();
 			this._toolTip = new System.Windows.Forms.ToolTip(this.components);
 			this._toolTipError = new System.Windows.Forms.ToolTip(this.components);
@@ -547,6 +547,7 @@ namespace EvviZo
 			this._btn_home.TabIndex = 0;
 			this._btn_home.Text = "ホーム";
 			this._btn_home.UseVisualStyleBackColor = true;
+			this._btn_home.Click += new System.EventHandler(this.ReturnToHome);
 			this.Controls.Add(this._btn_home);
 			//
 			// Panel1
@@ -583,6 +584,7 @@ namespace EvviZo
 			this._btn_paste_spec.TabIndex = 4;
 			this._btn_paste_spec.Text = "paste_spec";
 			this._btn_paste_spec.UseVisualStyleBackColor = true;
+			this._btn_paste_spec.Click += new System.EventHandler(this.btn_paste_spec_Click);
 			this.Controls.Add(this._btn_paste_spec);
 			//
 			// btn_do_lastspec
@@ -593,6 +595,7 @@ namespace EvviZo
 			this._btn_do_lastspec.TabIndex = 5;
 			this._btn_do_lastspec.Text = "do_lastspec";
 			this._btn_do_lastspec.UseVisualStyleBackColor = true;
+			this._btn_do_lastspec.Click += new System.EventHandler(this.btn_do_lastspec_Click);
 			this.Controls.Add(this._btn_do_lastspec);
 			//
 			// btn_setspec
@@ -603,6 +606,7 @@ namespace EvviZo
 			this._btn_setspec.TabIndex = 6;
 			this._btn_setspec.Text = "setspec";
 			this._btn_setspec.UseVisualStyleBackColor = true;
+			this._btn_setspec.Click += new System.EventHandler(this.btn_setspec_Click);
 			this.Controls.Add(this._btn_setspec);
 			//
 			// btn_del_select
@@ -613,6 +617,7 @@ namespace EvviZo
 			this._btn_del_select.TabIndex = 7;
 			this._btn_del_select.Text = "del_select";
 			this._btn_del_select.UseVisualStyleBackColor = true;
+			this._btn_del_select.Click += new System.EventHandler(this.btn_del_select_Click);
 			this.Controls.Add(this._btn_del_select);
 			//
 			// btn_del_all
@@ -623,6 +628,7 @@ namespace EvviZo
 			this._btn_del_all.TabIndex = 8;
 			this._btn_del_all.Text = "del_all";
 			this._btn_del_all.UseVisualStyleBackColor = true;
+			this._btn_del_all.Click += new System.EventHandler(this.btn_del_all_Click);
 			this.Controls.Add(this._btn_del_all);
 			//
 			// Label1
@@ -651,6 +657,7 @@ namespace EvviZo
 			this._c1fg_contents.Name = "c1fg_contents";
 			this._c1fg_contents.Size = new Size(420, 200);
 			this._c1fg_contents.TabIndex = 11;
+			this._c1fg_contents.Rows.Count = 1;
 			this.Controls.Add(this._c1fg_contents);
 			//
 			// c1fg_spec_detail
@@ -659,6 +666,10 @@ namespace EvviZo
 			this._c1fg_spec_detail.Name = "c1fg_spec_detail";
 			this._c1fg_spec_detail.Size = new Size(420, 200);
 			this._c1fg_spec_detail.TabIndex = 12;
+			this._c1fg_spec_detail.Rows.Count = 1;
+			this._c1fg_spec_detail.BeforeSort += new C1.Win.C1FlexGrid.SortColEventHandler(this.FlexGrid_SortSetting);
+			this._c1fg_spec_detail.OwnerDrawCell += new C1.Win.C1FlexGrid.OwnerDrawCellEventHandler(this.Grid_OwnerDrawCell);
+			this._c1fg_spec_detail.AfterDragRow += new C1.Win.C1FlexGrid.DragRowColEventHandler(this.Grid_AfterDragRow);
 			this.Controls.Add(this._c1fg_spec_detail);
 			//
 			// pnl_insdata_page1
@@ -723,6 +734,7 @@ namespace EvviZo
 			this._btn_ins_setting.TabIndex = 19;
 			this._btn_ins_setting.Text = "ins_setting";
 			this._btn_ins_setting.UseVisualStyleBackColor = true;
+			this._btn_ins_setting.Click += new System.EventHandler(this.btn_ins_setting_Click);
 			this.Controls.Add(this._btn_ins_setting);
 			//
 			// lbl_onsetdate_cap
@@ -743,6 +755,7 @@ namespace EvviZo
 			this._btn_next_prev.TabIndex = 21;
 			this._btn_next_prev.Text = "next_prev";
 			this._btn_next_prev.UseVisualStyleBackColor = true;
+			this._btn_next_prev.Click += new System.EventHandler(this.btn_next_prev_Click);
 			this.Controls.Add(this._btn_next_prev);
 			//
 			// GroupBox3
@@ -826,6 +839,7 @@ namespace EvviZo
 			this._cbbx_attending.Name = "cbbx_attending";
 			this._cbbx_attending.Size = new Size(140, 22);
 			this._cbbx_attending.TabIndex = 30;
+			this._cbbx_attending.SelectedIndexChanged += new System.EventHandler(this.q7);
 			this.Controls.Add(this._cbbx_attending);
 			//
 			// GroupBox4
@@ -863,6 +877,9 @@ namespace EvviZo
 			this._tbx_onsetdate2_pf.Name = "tbx_onsetdate2_pf";
 			this._tbx_onsetdate2_pf.Size = new Size(120, 22);
 			this._tbx_onsetdate2_pf.TabIndex = 34;
+			this._tbx_onsetdate2_pf.Enter += new System.EventHandler(this.DateTextBox2_Enter);
+			this._tbx_onsetdate2_pf.Validated += new System.EventHandler(this.DateTextBox_Validated);
+			this._tbx_onsetdate2_pf.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.TextBox_KeyPress);
 			this.Controls.Add(this._tbx_onsetdate2_pf);
 			//
 			// Label14
@@ -891,6 +908,9 @@ namespace EvviZo
 			this._tbx_onsetdate1_pf.Name = "tbx_onsetdate1_pf";
 			this._tbx_onsetdate1_pf.Size = new Size(120, 22);
 			this._tbx_onsetdate1_pf.TabIndex = 37;
+			this._tbx_onsetdate1_pf.Enter += new System.EventHandler(this.DateTextBox_Enter);
+			this._tbx_onsetdate1_pf.Validated += new System.EventHandler(this.DateTextBox_Validated);
+			this._tbx_onsetdate1_pf.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.TextBox_KeyPress);
 			this.Controls.Add(this._tbx_onsetdate1_pf);
 			//
 			// lbl_detaillist_count
@@ -921,6 +941,7 @@ namespace EvviZo
 			this._btn_onsetdate2_calender.TabIndex = 40;
 			this._btn_onsetdate2_calender.Text = "onsetdate2_calender";
 			this._btn_onsetdate2_calender.UseVisualStyleBackColor = true;
+			this._btn_onsetdate2_calender.Click += new System.EventHandler(this.btn_onsetdate2_calender_Click);
 			this.Controls.Add(this._btn_onsetdate2_calender);
 			//
 			// btn_onsetdate1_calender
@@ -931,6 +952,7 @@ namespace EvviZo
 			this._btn_onsetdate1_calender.TabIndex = 41;
 			this._btn_onsetdate1_calender.Text = "onsetdate1_calender";
 			this._btn_onsetdate1_calender.UseVisualStyleBackColor = true;
+			this._btn_onsetdate1_calender.Click += new System.EventHandler(this.btn_onsetdate1_calender_Click);
 			this.Controls.Add(this._btn_onsetdate1_calender);
 			//
 			// pnl_spec_detail
@@ -1141,6 +1163,7 @@ namespace EvviZo
 			this._btn_consultdate.TabIndex = 63;
 			this._btn_consultdate.Text = "consultdate";
 			this._btn_consultdate.UseVisualStyleBackColor = true;
+			this._btn_consultdate.Click += new System.EventHandler(this.btn_consultdate_Click);
 			this.Controls.Add(this._btn_consultdate);
 			//
 			// btn_add_spec
@@ -1151,6 +1174,7 @@ namespace EvviZo
 			this._btn_add_spec.TabIndex = 64;
 			this._btn_add_spec.Text = "add_spec";
 			this._btn_add_spec.UseVisualStyleBackColor = true;
+			this._btn_add_spec.Click += new System.EventHandler(this.btn_add_spec_Click);
 			this.Controls.Add(this._btn_add_spec);
 			//
 			// pnl_contents_disptype
@@ -1233,6 +1257,7 @@ namespace EvviZo
 			this._rbtn_payment_creditcardall.TabIndex = 73;
 			this._rbtn_payment_creditcardall.Text = "payment_creditcardall";
 			this._rbtn_payment_creditcardall.AutoSize = false;
+			this._rbtn_payment_creditcardall.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_creditcardall);
 			//
 			// rbtn_payment_cashall
@@ -1243,6 +1268,7 @@ namespace EvviZo
 			this._rbtn_payment_cashall.TabIndex = 74;
 			this._rbtn_payment_cashall.Text = "payment_cashall";
 			this._rbtn_payment_cashall.AutoSize = false;
+			this._rbtn_payment_cashall.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_cashall);
 			//
 			// rbtn_payment_none
@@ -1253,6 +1279,7 @@ namespace EvviZo
 			this._rbtn_payment_none.TabIndex = 75;
 			this._rbtn_payment_none.Text = "payment_none";
 			this._rbtn_payment_none.AutoSize = false;
+			this._rbtn_payment_none.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_none);
 			//
 			// rbtn_payment_both
@@ -1263,6 +1290,7 @@ namespace EvviZo
 			this._rbtn_payment_both.TabIndex = 76;
 			this._rbtn_payment_both.Text = "payment_both";
 			this._rbtn_payment_both.AutoSize = false;
+			this._rbtn_payment_both.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_both);
 			//
 			// gbx_deposit
@@ -1282,6 +1310,7 @@ namespace EvviZo
 			this._rbtn_deposit_payoff.TabIndex = 78;
 			this._rbtn_deposit_payoff.Text = "deposit_payoff";
 			this._rbtn_deposit_payoff.AutoSize = false;
+			this._rbtn_deposit_payoff.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_deposit_payoff);
 			//
 			// rbtn_deposit_usepart
@@ -1292,6 +1321,7 @@ namespace EvviZo
 			this._rbtn_deposit_usepart.TabIndex = 79;
 			this._rbtn_deposit_usepart.Text = "deposit_usepart";
 			this._rbtn_deposit_usepart.AutoSize = false;
+			this._rbtn_deposit_usepart.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_deposit_usepart);
 			//
 			// rbtn_deposit_none_use
@@ -1302,6 +1332,7 @@ namespace EvviZo
 			this._rbtn_deposit_none_use.TabIndex = 80;
 			this._rbtn_deposit_none_use.Text = "deposit_none_use";
 			this._rbtn_deposit_none_use.AutoSize = false;
+			this._rbtn_deposit_none_use.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_deposit_none_use);
 			//
 			// lbl_payment_edit_creditcard_cap
@@ -1501,6 +1532,7 @@ namespace EvviZo
 			this._btn_pay.TabIndex = 100;
 			this._btn_pay.Text = "pay";
 			this._btn_pay.UseVisualStyleBackColor = true;
+			this._btn_pay.Click += new System.EventHandler(this.btn_pay_Click);
 			this.Controls.Add(this._btn_pay);
 			//
 			// tbx_payment_creditcard
@@ -1509,6 +1541,11 @@ namespace EvviZo
 			this._tbx_payment_creditcard.Name = "tbx_payment_creditcard";
 			this._tbx_payment_creditcard.Size = new Size(120, 22);
 			this._tbx_payment_creditcard.TabIndex = 101;
+			this._tbx_payment_creditcard.Enter += new System.EventHandler(this.TextBox_SelectAll);
+			this._tbx_payment_creditcard.Leave += new System.EventHandler(this.SecondPayTextBox_Leave);
+			this._tbx_payment_creditcard.TextChanged += new System.EventHandler(this.SecondPayTextBox_TextChanged);
+			this._tbx_payment_creditcard.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.SecondPayTextBox_KeyPress);
+			this._tbx_payment_creditcard.DoubleClick += new System.EventHandler(this.SecondPayTextBox_FillRemainder);
 			this.Controls.Add(this._tbx_payment_creditcard);
 			//
 			// tbx_deposit_apply
@@ -1517,6 +1554,8 @@ namespace EvviZo
 			this._tbx_deposit_apply.Name = "tbx_deposit_apply";
 			this._tbx_deposit_apply.Size = new Size(120, 22);
 			this._tbx_deposit_apply.TabIndex = 102;
+			this._tbx_deposit_apply.Enter += new System.EventHandler(this.TextBox_SelectAll);
+			this._tbx_deposit_apply.TextChanged += new System.EventHandler(this.UsePointTextBox_TextChanged);
 			this.Controls.Add(this._tbx_deposit_apply);
 			//
 			// tbx_payment_cash
@@ -1525,6 +1564,11 @@ namespace EvviZo
 			this._tbx_payment_cash.Name = "tbx_payment_cash";
 			this._tbx_payment_cash.Size = new Size(120, 22);
 			this._tbx_payment_cash.TabIndex = 103;
+			this._tbx_payment_cash.Enter += new System.EventHandler(this.TextBox_SelectAll);
+			this._tbx_payment_cash.Leave += new System.EventHandler(this.FirstPayTextBox_Leave);
+			this._tbx_payment_cash.TextChanged += new System.EventHandler(this.FirstPayTextBox_TextChanged);
+			this._tbx_payment_cash.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.FirstPayTextBox_KeyPress);
+			this._tbx_payment_cash.DoubleClick += new System.EventHandler(this.FirstPayTextBox_FillRemainder);
 			this.Controls.Add(this._tbx_payment_cash);
 			//
 			// tbx_discount
@@ -1533,6 +1577,8 @@ namespace EvviZo
 			this._tbx_discount.Name = "tbx_discount";
 			this._tbx_discount.Size = new Size(120, 22);
 			this._tbx_discount.TabIndex = 104;
+			this._tbx_discount.Enter += new System.EventHandler(this.TextBox_SelectAll);
+			this._tbx_discount.Validating += new System.ComponentModel.CancelEventHandler(this.DiscountTextBox_Validating);
 			this.Controls.Add(this._tbx_discount);
 			//
 			// Label158
@@ -1553,6 +1599,7 @@ namespace EvviZo
 			this._btn_print_specsheet.TabIndex = 106;
 			this._btn_print_specsheet.Text = "print_specsheet";
 			this._btn_print_specsheet.UseVisualStyleBackColor = true;
+			this._btn_print_specsheet.Click += new System.EventHandler(this.btn_print_specsheet_Click);
 			this.Controls.Add(this._btn_print_specsheet);
 			//
 			// Label159
@@ -1653,6 +1700,7 @@ namespace EvviZo
 			this._lbl_remain_result.TabIndex = 116;
 			this._lbl_remain_result.Text = "remain_result";
 			this._lbl_remain_result.AutoSize = false;
+			this._lbl_remain_result.TextChanged += new System.EventHandler(this.ChangeAmount_TextChanged);
 			this.Controls.Add(this._lbl_remain_result);
 			//
 			// lbl_payment_result
@@ -1703,6 +1751,7 @@ namespace EvviZo
 			this._btn_change_discountmethod.TabIndex = 121;
 			this._btn_change_discountmethod.Text = "change_discountmethod";
 			this._btn_change_discountmethod.UseVisualStyleBackColor = true;
+			this._btn_change_discountmethod.Click += new System.EventHandler(this.btn_change_discountmethod_Click);
 			this.Controls.Add(this._btn_change_discountmethod);
 			//
 			// pnl_deposit_edit
@@ -1853,6 +1902,7 @@ namespace EvviZo
 			this._btn_point.TabIndex = 137;
 			this._btn_point.Text = "point";
 			this._btn_point.UseVisualStyleBackColor = true;
+			this._btn_point.Click += new System.EventHandler(this.btn_point_Click);
 			this.Controls.Add(this._btn_point);
 			//
 			// pnl_selectspec_insdata_page2
@@ -2133,6 +2183,8 @@ namespace EvviZo
 			this._dbtn_consult_category8.TabIndex = 167;
 			this._dbtn_consult_category8.Text = "consult_category8";
 			this._dbtn_consult_category8.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category8.Tag = "8";
+			this._dbtn_consult_category8.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category8);
 			//
 			// dbtn_consult_category7
@@ -2143,6 +2195,8 @@ namespace EvviZo
 			this._dbtn_consult_category7.TabIndex = 168;
 			this._dbtn_consult_category7.Text = "consult_category7";
 			this._dbtn_consult_category7.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category7.Tag = "7";
+			this._dbtn_consult_category7.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category7);
 			//
 			// dbtn_consult_category6
@@ -2153,6 +2207,8 @@ namespace EvviZo
 			this._dbtn_consult_category6.TabIndex = 169;
 			this._dbtn_consult_category6.Text = "consult_category6";
 			this._dbtn_consult_category6.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category6.Tag = "6";
+			this._dbtn_consult_category6.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category6);
 			//
 			// dbtn_consult_category5
@@ -2163,6 +2219,8 @@ namespace EvviZo
 			this._dbtn_consult_category5.TabIndex = 170;
 			this._dbtn_consult_category5.Text = "consult_category5";
 			this._dbtn_consult_category5.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category5.Tag = "5";
+			this._dbtn_consult_category5.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category5);
 			//
 			// dbtn_consult_category4
@@ -2173,6 +2231,8 @@ namespace EvviZo
 			this._dbtn_consult_category4.TabIndex = 171;
 			this._dbtn_consult_category4.Text = "consult_category4";
 			this._dbtn_consult_category4.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category4.Tag = "4";
+			this._dbtn_consult_category4.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category4);
 			//
 			// dbtn_consult_category3
@@ -2183,6 +2243,8 @@ namespace EvviZo
 			this._dbtn_consult_category3.TabIndex = 172;
 			this._dbtn_consult_category3.Text = "consult_category3";
 			this._dbtn_consult_category3.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category3.Tag = "3";
+			this._dbtn_consult_category3.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category3);
 			//
 			// dbtn_consult_category2
@@ -2193,6 +2255,8 @@ namespace EvviZo
 			this._dbtn_consult_category2.TabIndex = 173;
 			this._dbtn_consult_category2.Text = "consult_category2";
 			this._dbtn_consult_category2.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category2.Tag = "2";
+			this._dbtn_consult_category2.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category2);
 			//
 			// dbtn_consult_category1
@@ -2203,6 +2267,8 @@ namespace EvviZo
 			this._dbtn_consult_category1.TabIndex = 174;
 			this._dbtn_consult_category1.Text = "consult_category1";
 			this._dbtn_consult_category1.UseVisualStyleBackColor = true;
+			this._dbtn_consult_category1.Tag = "1";
+			this._dbtn_consult_category1.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
 			this.Controls.Add(this._dbtn_consult_category1);
 			//
 			// lbl_karte_no
@@ -2237,6 +2303,7 @@ namespace EvviZo
 			this._c1fg_specset.Name = "c1fg_specset";
 			this._c1fg_specset.Size = new Size(420, 200);
 			this._c1fg_specset.TabIndex = 178;
+			this._c1fg_specset.Rows.Count = 1;
 			this.Controls.Add(this._c1fg_specset);
 			//
 			// lbl_disclaimer
@@ -2303,6 +2370,7 @@ namespace EvviZo
 			this._btn_diagnosis.TabIndex = 185;
 			this._btn_diagnosis.Text = "diagnosis";
 			this._btn_diagnosis.UseVisualStyleBackColor = true;
+			this._btn_diagnosis.Click += new System.EventHandler(this.btn_diagnosis_Click);
 			this.Controls.Add(this._btn_diagnosis);
 			//
 			// btn_diagnosis2_pf
@@ -2313,6 +2381,7 @@ namespace EvviZo
 			this._btn_diagnosis2_pf.TabIndex = 186;
 			this._btn_diagnosis2_pf.Text = "diagnosis2_pf";
 			this._btn_diagnosis2_pf.UseVisualStyleBackColor = true;
+			this._btn_diagnosis2_pf.Click += new System.EventHandler(this.btn_diagnosis2_pf_Click);
 			this.Controls.Add(this._btn_diagnosis2_pf);
 			//
 			// btn_diagnosis1_pf
@@ -2323,6 +2392,7 @@ namespace EvviZo
 			this._btn_diagnosis1_pf.TabIndex = 187;
 			this._btn_diagnosis1_pf.Text = "diagnosis1_pf";
 			this._btn_diagnosis1_pf.UseVisualStyleBackColor = true;
+			this._btn_diagnosis1_pf.Click += new System.EventHandler(this.btn_diagnosis1_pf_Click);
 			this.Controls.Add(this._btn_diagnosis1_pf);
 			//
 			// GroupBox13
@@ -2342,6 +2412,7 @@ namespace EvviZo
 			this._cbx_ins.TabIndex = 189;
 			this._cbx_ins.Text = "ins";
 			this._cbx_ins.AutoSize = false;
+			this._cbx_ins.CheckedChanged += new System.EventHandler(this.cbx_ins_CheckedChanged);
 			this.Controls.Add(this._cbx_ins);
 			//
 			// Label5
@@ -2570,6 +2641,7 @@ namespace EvviZo
 			this._btn_set_today1.TabIndex = 212;
 			this._btn_set_today1.Text = "set_today1";
 			this._btn_set_today1.UseVisualStyleBackColor = true;
+			this._btn_set_today1.Click += new System.EventHandler(this.btn_set_today1_Click);
 			this.Controls.Add(this._btn_set_today1);
 			//
 			// btn_set_yesterday1
@@ -2580,6 +2652,7 @@ namespace EvviZo
 			this._btn_set_yesterday1.TabIndex = 213;
 			this._btn_set_yesterday1.Text = "set_yesterday1";
 			this._btn_set_yesterday1.UseVisualStyleBackColor = true;
+			this._btn_set_yesterday1.Click += new System.EventHandler(this.btn_set_yesterday1_Click);
 			this.Controls.Add(this._btn_set_yesterday1);
 			//
 			// lbl_approval_no_method
@@ -2688,6 +2761,7 @@ namespace EvviZo
 			this._btn_set_today2.TabIndex = 225;
 			this._btn_set_today2.Text = "set_today2";
 			this._btn_set_today2.UseVisualStyleBackColor = true;
+			this._btn_set_today2.Click += new System.EventHandler(this.btn_set_today2_Click);
 			this.Controls.Add(this._btn_set_today2);
 			//
 			// btn_set_yesterday2
@@ -2698,6 +2772,7 @@ namespace EvviZo
 			this._btn_set_yesterday2.TabIndex = 226;
 			this._btn_set_yesterday2.Text = "set_yesterday2";
 			this._btn_set_yesterday2.UseVisualStyleBackColor = true;
+			this._btn_set_yesterday2.Click += new System.EventHandler(this.btn_set_yesterday2_Click);
 			this.Controls.Add(this._btn_set_yesterday2);
 			//
 			// Label18
@@ -2766,6 +2841,7 @@ namespace EvviZo
 			this._btn_paydate.TabIndex = 233;
 			this._btn_paydate.Text = "paydate";
 			this._btn_paydate.UseVisualStyleBackColor = true;
+			this._btn_paydate.Click += new System.EventHandler(this.btn_paydate_Click);
 			this.Controls.Add(this._btn_paydate);
 			//
 			// tbx_account_date
@@ -2774,6 +2850,9 @@ namespace EvviZo
 			this._tbx_account_date.Name = "tbx_account_date";
 			this._tbx_account_date.Size = new Size(120, 22);
 			this._tbx_account_date.TabIndex = 234;
+			this._tbx_account_date.Enter += new System.EventHandler(this.qA);
+			this._tbx_account_date.Leave += new System.EventHandler(this.vL);
+			this._tbx_account_date.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.TextBox_KeyPress);
 			this.Controls.Add(this._tbx_account_date);
 			//
 			// lbl_account_date_cap
@@ -2852,6 +2931,8 @@ namespace EvviZo
 			this._tbx_payback_withdrawal_amount.Name = "tbx_payback_withdrawal_amount";
 			this._tbx_payback_withdrawal_amount.Size = new Size(120, 22);
 			this._tbx_payback_withdrawal_amount.TabIndex = 240;
+			this._tbx_payback_withdrawal_amount.Enter += new System.EventHandler(this.q0);
+			this._tbx_payback_withdrawal_amount.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.wU);
 			this.Controls.Add(this._tbx_payback_withdrawal_amount);
 			//
 			// tbx_payback_withdrawal_date
@@ -2860,6 +2941,8 @@ namespace EvviZo
 			this._tbx_payback_withdrawal_date.Name = "tbx_payback_withdrawal_date";
 			this._tbx_payback_withdrawal_date.Size = new Size(120, 22);
 			this._tbx_payback_withdrawal_date.TabIndex = 241;
+			this._tbx_payback_withdrawal_date.Enter += new System.EventHandler(this.q3);
+			this._tbx_payback_withdrawal_date.Validated += new System.EventHandler(this.qj);
 			this.Controls.Add(this._tbx_payback_withdrawal_date);
 			//
 			// lbl_cap_deposit_withdrawal
@@ -2930,6 +3013,7 @@ namespace EvviZo
 			this._btn_payback_withdrawal.TabIndex = 248;
 			this._btn_payback_withdrawal.Text = "payback_withdrawal";
 			this._btn_payback_withdrawal.UseVisualStyleBackColor = true;
+			this._btn_payback_withdrawal.Click += new System.EventHandler(this.btn_payback_withdrawal_Click);
 			this.Controls.Add(this._btn_payback_withdrawal);
 			//
 			// rbtn_withdrawal
@@ -3049,6 +3133,7 @@ namespace EvviZo
 			this._btn_payback_withdrawal_date.TabIndex = 260;
 			this._btn_payback_withdrawal_date.Text = "payback_withdrawal_date";
 			this._btn_payback_withdrawal_date.UseVisualStyleBackColor = true;
+			this._btn_payback_withdrawal_date.Click += new System.EventHandler(this.btn_payback_withdrawal_date_Click);
 			this.Controls.Add(this._btn_payback_withdrawal_date);
 			//
 			// lbl_payback_withdrawal_date
@@ -3150,6 +3235,7 @@ namespace EvviZo
 			this._btn_print_receipt_withdrawal.TabIndex = 271;
 			this._btn_print_receipt_withdrawal.Text = "print_receipt_withdrawal";
 			this._btn_print_receipt_withdrawal.UseVisualStyleBackColor = true;
+			this._btn_print_receipt_withdrawal.Click += new System.EventHandler(this.btn_print_receipt_withdrawal_Click);
 			this.Controls.Add(this._btn_print_receipt_withdrawal);
 			//
 			// cbbx_sheettype_receipt_withdrawal
@@ -3286,6 +3372,7 @@ namespace EvviZo
 			this._btn_print_bill.TabIndex = 285;
 			this._btn_print_bill.Text = "print_bill";
 			this._btn_print_bill.UseVisualStyleBackColor = true;
+			this._btn_print_bill.Click += new System.EventHandler(this.btn_print_bill_Click);
 			this.Controls.Add(this._btn_print_bill);
 			//
 			// rbtn_bill_limit_month
@@ -3306,6 +3393,7 @@ namespace EvviZo
 			this._btn_bill_limitdate.TabIndex = 287;
 			this._btn_bill_limitdate.Text = "bill_limitdate";
 			this._btn_bill_limitdate.UseVisualStyleBackColor = true;
+			this._btn_bill_limitdate.Click += new System.EventHandler(this.btn_bill_limitdate_Click);
 			this.Controls.Add(this._btn_bill_limitdate);
 			//
 			// btn_bill_date
@@ -3316,6 +3404,7 @@ namespace EvviZo
 			this._btn_bill_date.TabIndex = 288;
 			this._btn_bill_date.Text = "bill_date";
 			this._btn_bill_date.UseVisualStyleBackColor = true;
+			this._btn_bill_date.Click += new System.EventHandler(this.btn_bill_date_Click);
 			this.Controls.Add(this._btn_bill_date);
 			//
 			// tbx_bill_comment
@@ -3332,6 +3421,8 @@ namespace EvviZo
 			this._tbx_bill_limitdate.Name = "tbx_bill_limitdate";
 			this._tbx_bill_limitdate.Size = new Size(120, 22);
 			this._tbx_bill_limitdate.TabIndex = 290;
+			this._tbx_bill_limitdate.Enter += new System.EventHandler(this.q3);
+			this._tbx_bill_limitdate.Validated += new System.EventHandler(this.qj);
 			this.Controls.Add(this._tbx_bill_limitdate);
 			//
 			// tbx_bill_amount
@@ -3356,6 +3447,8 @@ namespace EvviZo
 			this._tbx_bill_date.Name = "tbx_bill_date";
 			this._tbx_bill_date.Size = new Size(120, 22);
 			this._tbx_bill_date.TabIndex = 293;
+			this._tbx_bill_date.Enter += new System.EventHandler(this.qU);
+			this._tbx_bill_date.Validated += new System.EventHandler(this.q5);
 			this.Controls.Add(this._tbx_bill_date);
 			//
 			// Label47
@@ -3455,6 +3548,7 @@ namespace EvviZo
 			this._btn_print_receipt.TabIndex = 303;
 			this._btn_print_receipt.Text = "print_receipt";
 			this._btn_print_receipt.UseVisualStyleBackColor = true;
+			this._btn_print_receipt.Click += new System.EventHandler(this.btn_print_receipt_Click);
 			this.Controls.Add(this._btn_print_receipt);
 			//
 			// btn_receipt_date
@@ -3465,6 +3559,7 @@ namespace EvviZo
 			this._btn_receipt_date.TabIndex = 304;
 			this._btn_receipt_date.Text = "receipt_date";
 			this._btn_receipt_date.UseVisualStyleBackColor = true;
+			this._btn_receipt_date.Click += new System.EventHandler(this.btn_receipt_date_Click);
 			this.Controls.Add(this._btn_receipt_date);
 			//
 			// tbx_receipt_total
@@ -3489,6 +3584,8 @@ namespace EvviZo
 			this._tbx_receipt_date.Name = "tbx_receipt_date";
 			this._tbx_receipt_date.Size = new Size(120, 22);
 			this._tbx_receipt_date.TabIndex = 307;
+			this._tbx_receipt_date.Enter += new System.EventHandler(this.qU);
+			this._tbx_receipt_date.Validated += new System.EventHandler(this.q5);
 			this.Controls.Add(this._tbx_receipt_date);
 			//
 			// Label61
@@ -3596,6 +3693,7 @@ namespace EvviZo
 			this._cbx_loss_unpaid.TabIndex = 318;
 			this._cbx_loss_unpaid.Text = "loss_unpaid";
 			this._cbx_loss_unpaid.AutoSize = false;
+			this._cbx_loss_unpaid.CheckedChanged += new System.EventHandler(this.cbx_loss_unpaid_CheckedChanged);
 			this.Controls.Add(this._cbx_loss_unpaid);
 			//
 			// Label48
@@ -3634,6 +3732,7 @@ namespace EvviZo
 			this._cbx_userflag2.TabIndex = 322;
 			this._cbx_userflag2.Text = "userflag2";
 			this._cbx_userflag2.AutoSize = false;
+			this._cbx_userflag2.CheckedChanged += new System.EventHandler(this.Kd);
 			this.Controls.Add(this._cbx_userflag2);
 			//
 			// cbx_userflag1
@@ -3644,6 +3743,7 @@ namespace EvviZo
 			this._cbx_userflag1.TabIndex = 323;
 			this._cbx_userflag1.Text = "userflag1";
 			this._cbx_userflag1.AutoSize = false;
+			this._cbx_userflag1.CheckedChanged += new System.EventHandler(this.KK);
 			this.Controls.Add(this._cbx_userflag1);
 			//
 			// cbx_DEBUG_webapproval
@@ -3700,6 +3800,7 @@ namespace EvviZo
 			this._btn_ltab_speclist.TabIndex = 329;
 			this._btn_ltab_speclist.Text = "ltab_speclist";
 			this._btn_ltab_speclist.UseVisualStyleBackColor = true;
+			this._btn_ltab_speclist.Click += new System.EventHandler(this.ReturnToSpecList);
 			this.Controls.Add(this._btn_ltab_speclist);
 			//
 			// btn_ltab_account
@@ -3710,6 +3811,7 @@ namespace EvviZo
 			this._btn_ltab_account.TabIndex = 330;
 			this._btn_ltab_account.Text = "ltab_account";
 			this._btn_ltab_account.UseVisualStyleBackColor = true;
+			this._btn_ltab_account.Click += new System.EventHandler(this.IgnoreEvent);
 			this.Controls.Add(this._btn_ltab_account);
 			//
 			// btn_back
@@ -3720,6 +3822,7 @@ namespace EvviZo
 			this._btn_back.TabIndex = 331;
 			this._btn_back.Text = "戻る";
 			this._btn_back.UseVisualStyleBackColor = true;
+			this._btn_back.Click += new System.EventHandler(this.ReturnToSpecList);
 			this.Controls.Add(this._btn_back);
 			//
 			// Label56
@@ -3820,6 +3923,7 @@ namespace EvviZo
 			this._cbx_unpaid_notpay.TabIndex = 342;
 			this._cbx_unpaid_notpay.Text = "unpaid_notpay";
 			this._cbx_unpaid_notpay.AutoSize = false;
+			this._cbx_unpaid_notpay.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._cbx_unpaid_notpay);
 			//
 			// lbl_userflag_not_use
@@ -3840,6 +3944,7 @@ namespace EvviZo
 			this._btn_bill_today.TabIndex = 344;
 			this._btn_bill_today.Text = "bill_today";
 			this._btn_bill_today.UseVisualStyleBackColor = true;
+			this._btn_bill_today.Click += new System.EventHandler(this.btn_bill_today_Click);
 			this.Controls.Add(this._btn_bill_today);
 			//
 			// btn_receipt
@@ -3962,6 +4067,7 @@ namespace EvviZo
 			this._btn_ryokin_disp_type.TabIndex = 357;
 			this._btn_ryokin_disp_type.Text = "ryokin_disp_type";
 			this._btn_ryokin_disp_type.UseVisualStyleBackColor = true;
+			this._btn_ryokin_disp_type.Click += new System.EventHandler(this.cmd_shwy_Click);
 			this.Controls.Add(this._btn_ryokin_disp_type);
 			//
 			// lbl_ryokin_disp_type
@@ -4008,6 +4114,7 @@ namespace EvviZo
 			this._btn_consult_date_next.TabIndex = 362;
 			this._btn_consult_date_next.Text = "consult_date_next";
 			this._btn_consult_date_next.UseVisualStyleBackColor = true;
+			this._btn_consult_date_next.Click += new System.EventHandler(this.btn_consult_date_next_Click);
 			this.Controls.Add(this._btn_consult_date_next);
 			//
 			// btn_consult_date_prev
@@ -4018,6 +4125,7 @@ namespace EvviZo
 			this._btn_consult_date_prev.TabIndex = 363;
 			this._btn_consult_date_prev.Text = "consult_date_prev";
 			this._btn_consult_date_prev.UseVisualStyleBackColor = true;
+			this._btn_consult_date_prev.Click += new System.EventHandler(this.btn_consult_date_prev_Click);
 			this.Controls.Add(this._btn_consult_date_prev);
 			//
 			// btn_sort_spec_detail
@@ -4028,6 +4136,7 @@ namespace EvviZo
 			this._btn_sort_spec_detail.TabIndex = 364;
 			this._btn_sort_spec_detail.Text = "sort_spec_detail";
 			this._btn_sort_spec_detail.UseVisualStyleBackColor = true;
+			this._btn_sort_spec_detail.Click += new System.EventHandler(this.btn_sort_spec_detail_Click);
 			this.Controls.Add(this._btn_sort_spec_detail);
 			//
 			// pnl_pt

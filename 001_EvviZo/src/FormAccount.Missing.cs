@@ -7,81 +7,86 @@ namespace EvviZo
 	public partial class FormAccount
 	{
 		// Members the pieces call that no piece of the class holds; each names its callers (and, for a
-		// handler, the control of FormAccount.Designer.cs it is wired to). Until their bodies are written
-		// from the callers they refuse, as FormConsultHistory.Missing.cs does. The open/close labels of the
-		// deposit and payment edits show and hide their edit panels (BillingForm names them
-		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
+		// handler, the control of FormAccount.Designer.cs it is wired to). Those the screen's controls reach
+		// are written from their callers and from their twins (the single and the multi account, w.ae); the
+		// ones that come only after the spec's tables are read refuse until written, as
+		// FormConsultHistory.Missing.cs does. The open/close labels of the deposit and payment edits show and
+		// hide their edit panels (BillingForm names them Open/CloseDepositEditLabel_Click; the payment
+		// panel's VisibleChanged reacts to it).
 
-		// .4.Designer.cs:76 (_btn_do_last_diag_anicom_ipet Click)
+		// .4.Designer.cs:76 (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
 		private void vo(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.vo");
+			_tbx_diagnosis1_anicom_ipet.Text = kuf.diagnosis1;
+			_tbx_diagnosis2_anicom_ipet.Text = kuf.diagnosis2;
 		}
 
-		// .4.Designer.cs:101 (_btn_do_last_diag2_pf Click)
+		// .4.Designer.cs:101 (_btn_do_last_diag2_pf Click): the second diagnosis and its onset date of the spec's insurance data.
 		private void xm(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.xm");
+			_tbx_diagnosis2_pf.Text = kuf.diagnosis2;
+			_tbx_onsetdate2_pf.Text = kuf.onset_date2;
 		}
 
-		// .4.Designer.cs:126 (_btn_do_last_diag1_pf Click)
+		// .4.Designer.cs:126 (_btn_do_last_diag1_pf Click): the first diagnosis and its onset date of the spec's insurance data.
 		private void xu(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.xu");
+			_tbx_diagnosis1_pf.Text = kuf.diagnosis1;
+			_tbx_onsetdate1_pf.Text = kuf.onset_date1;
 		}
 
-		// .4.Designer.cs:152 (_btn_attending_default_page1)
+		// .4.Designer.cs:152 (_btn_attending_default_page1 Click): the attending back to the list's first entry, the default.
 		private void qf(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.qf");
+			_cbbx_attending.SelectedIndex = _cbbx_attending.Items.Count > 0 ? 0 : -1;
 		}
 
-		// .4.Designer.cs:179 (_btn_cashier_default Click)
+		// .4.Designer.cs:179 (_btn_cashier_default Click): the cashier back to the list's first entry, the default.
 		private void qC(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.qC");
+			_cbbx_cashier.SelectedIndex = _cbbx_cashier.Items.Count > 0 ? 0 : -1;
 		}
 
-		// .4.Designer.cs:459 (_cbx_multi_auto_print CheckedChanged)
+		// .4.Designer.cs:459 (_cbx_multi_auto_print CheckedChanged): while the spec sheets print with the payment, their print button is not needed.
 		private void Kt(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kt");
+			koz.Enabled = !knq.Checked;
 		}
 
 		// .4.Designer.cs:806 (_btn_multi_point Click)
 		private void Kz(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kz");
+			ShowPointDialog();
 		}
 
-		// .4.Designer.cs:845 (_cbx_multi_userflag2 CheckedChanged)
+		// .4.Designer.cs:845 (_cbx_multi_userflag2 CheckedChanged; cbx_userflag2 too)
 		private void Kd(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kd");
+			kwk = ((CheckBox)sender).Checked;
 		}
 
-		// .4.Designer.cs:870 (_cbx_multi_userflag1 CheckedChanged)
+		// .4.Designer.cs:870 (_cbx_multi_userflag1 CheckedChanged; cbx_userflag1 too)
 		private void KK(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KK");
+			kwj = ((CheckBox)sender).Checked;
 		}
 
-		// .4.Designer.cs:954 (_btn_multi_paydate Click)
+		// .4.Designer.cs:954 (_btn_multi_paydate Click): the calendar under the account date.
 		private void Kr(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kr");
+			SetTextBox_DateTime(kot);
 		}
 
 		// .4.Designer.cs:993 (_btn_multi_pay Click)
 		private void Ky(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Ky");
+			Pay();
 		}
 
 		// .4.Designer.cs:1032 (_btn_multi_print_specsheet Click)
 		private void K1(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.K1");
+			ShowPrintSettingSpecSheet(false);
 		}
 
 		// .4.Designer.cs:1085 (_lbl_multi_close_paymentedit Click)
@@ -90,22 +95,22 @@ namespace EvviZo
 			_pnl_multi_payment_edit.Visible = false;
 		}
 
-		// .4.Designer.cs:1124 (_rbtn_multi_payment_creditcardall CheckedChanged)
+		// .4.Designer.cs:1124 (_rbtn_multi_payment_creditcardall CheckedChanged): the amounts of the pets' accounts again.
 		private void KW(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KW");
+			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1174 (_rbtn_multi_payment_cashall CheckedChanged)
+		// .4.Designer.cs:1174 (_rbtn_multi_payment_cashall CheckedChanged): the amounts of the pets' accounts again.
 		private void K7(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.K7");
+			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1199 (_rbtn_multi_payment_none CheckedChanged)
+		// .4.Designer.cs:1199 (_rbtn_multi_payment_none CheckedChanged): the amounts of the pets' accounts again.
 		private void Kh(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kh");
+			OnRefreshEvent(sender, e);
 		}
 
 		// .4.Designer.cs:1252 (_lbl_multi_open_depositedit Click)
@@ -120,46 +125,48 @@ namespace EvviZo
 			_pnl_multi_deposit_edit.Visible = false;
 		}
 
-		// .4.Designer.cs:1372 (_rbtn_multi_deposit_payoff CheckedChanged)
+		// .4.Designer.cs:1372 (_rbtn_multi_deposit_payoff CheckedChanged): the amounts of the pets' accounts again.
 		private void K9(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.K9");
+			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1397 (_rbtn_multi_deposit_usepart CheckedChanged)
+		// .4.Designer.cs:1397 (_rbtn_multi_deposit_usepart CheckedChanged): the amounts of the pets' accounts again.
 		private void Kx(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kx");
+			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1422 (_rbtn_multi_deposit_none_use CheckedChanged)
+		// .4.Designer.cs:1422 (_rbtn_multi_deposit_none_use CheckedChanged): the amounts of the pets' accounts again.
 		private void Kc(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kc");
+			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1447 (_tbx_multi_deposit_apply Leave)
+		// .4.Designer.cs:1447 (_tbx_multi_deposit_apply Leave): the deposit used, as a number.
 		private void Kb(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kb");
+			TextBox box = (TextBox)sender;
+			ksw = kyd(box.Text);
+			box.Text = ksw.ToString((string)global::g.kk.yie());
 		}
 
-		// .4.Designer.cs:1448 (_tbx_multi_deposit_apply Leave)
+		// .4.Designer.cs:1448 (_tbx_multi_deposit_apply Enter)
 		private void KF(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KF");
+			TextBox_SelectAll(sender, e);
 		}
 
-		// .4.Designer.cs:1449 (_tbx_multi_deposit_apply Leave)
+		// .4.Designer.cs:1449 (_tbx_multi_deposit_apply TextChanged): the deposit used, as the single account's box takes it.
 		private void KQ(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KQ");
+			UsePointTextBox_TextChanged(sender, e);
 		}
 
 		// .4.cs:126 (_cbx_multi_unpaid_notpay CheckedChanged)
 		private void Kg(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.Kg");
+			OnRefreshEvent(sender, e);
 		}
 
 		// .4.cs:218 (_lbl_multi_open_paymentedit Click)
@@ -168,16 +175,19 @@ namespace EvviZo
 			_pnl_multi_payment_edit.Visible = true;
 		}
 
-		// .4.cs:294 (_btn_multi_next_prev Click)
+		// .4.cs:294 (_btn_multi_next_prev Click): between the pets' spec sheets and their insurance.
 		private void q4(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.q4");
+			knr.Visible = !knr.Visible;
+			kns.Visible = !knr.Visible;
 		}
 
-		// .4.cs:346 (_rbtn_pet_multi CheckedChanged)
+		// .4.cs:346 (_rbtn_pet_multi CheckedChanged): the accounts of all the pets together.
 		private void qu(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.qu");
+			kul = kqo.Checked;
+			knp.Visible = kul;
+			OnRefreshEvent(sender, e);
 		}
 
 		// .4.cs:398 (_lbl_open_depositedit Click)
@@ -204,76 +214,100 @@ namespace EvviZo
 			_pnl_payment_edit.Visible = false;
 		}
 
-		// .4.cs:664 (_cbbx_specselect_edit_disp SelectedIndexChanged)
+		// .4.cs:664 (_cbbx_specselect_edit_disp SelectedIndexChanged): the chosen sheet's insurance data on the screen.
 		private void br(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.br");
+			int index = krh.SelectedIndex;
+			if (index < 0 || index >= kui.Count)
+			{
+				return;
+			}
+			kuj = index + 1;
+			kuf = kui[index].ds_spec_ins;
+			v();
 		}
 
-		// .4.cs:688 (_btn_copy_spec_detail Click)
+		// .4.cs:688 (_btn_copy_spec_detail Click): the spec's details are kept for pasting (btn_paste_spec).
 		private void c8(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.c8");
+			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_spec_detail;
+			spec_detail_copy_itemlist.Clear();
+			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)
+			{
+				object[] cells = new object[grid.Cols.Count];
+				for (int col = 0; col < cells.Length; col++)
+				{
+					cells[col] = grid[row, col];
+				}
+				spec_detail_copy_itemlist.Add(cells);
+			}
+			kup = spec_detail_copy_itemlist.Count > 0;
+			new DialogSpecDetailCopyPaste(kup ? 0 : -1, spec_detail_copy_itemlist.Count).ShowDialog(this);
 		}
 
-		// .4.cs:714 (_tbx_diagnosis1_anicom_ipet_disp Leave)
+		// .4.cs:714 (_tbx_diagnosis1_anicom_ipet_disp Leave): a changed diagnosis goes into the insurance data.
 		private void KS(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KS");
+			if (krj.Text == kwc)
+			{
+				return;
+			}
+			kuf.diagnosis1 = krj.Text;
+			_tbx_diagnosis1_anicom_ipet.Text = krj.Text;
 		}
 
-		// .4.cs:715 (_tbx_diagnosis1_anicom_ipet_disp Enter)
+		// .4.cs:715 (_tbx_diagnosis1_anicom_ipet_disp Enter): the text before the edit.
 		private void KM(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KM");
+			kwc = krj.Text;
 		}
 
 		// .4.cs:742 (_tbx_diagnosis2_anicom_ipet_disp Leave)
 		private void K2(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.K2");
+			if (krk.Text == kwc)
+			{
+				return;
+			}
+			kuf.diagnosis2 = krk.Text;
+			_tbx_diagnosis2_anicom_ipet.Text = krk.Text;
 		}
 
 		// .4.cs:743 (_tbx_diagnosis2_anicom_ipet_disp Enter)
 		private void KE(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KE");
+			kwc = krk.Text;
 		}
 
 		// .4.cs:797 (_btn_print_specsheet_setting_only Click)
 		private void KX(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KX");
+			ShowPrintSettingSpecSheet(true);
 		}
 
 		// .4.cs:821 (_btn_multi_print_specsheet_setting_only Click)
 		private void KN(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KN");
+			ShowPrintSettingSpecSheet(true);
 		}
 
-		// .4.cs:845 (_btn_print_receipt_withdrawal_setting_only Click)
+		// .4.cs:845 (_btn_print_receipt_withdrawal_setting_only Click): the print settings of the deposit receipt, without printing.
 		private void KA(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.KA");
+			frm_printsetting_receipt = new FormPrintSettingReceipt(FormPrintSettingReceipt.ReceiptType.DepositWithdrawal, true);
+			frm_printsetting_receipt.ShowDialog(this);
 		}
 
-		// .4.cs:978 (Activated)
-		private void zj(object sender, EventArgs e)
-		{
-			throw new NotSupportedException("FormAccount.zj");
-		}
-
-		// .4.cs:980 (Shown)
+		// .4.cs:980 (Shown): the focus waits on the dummy button, so no box starts in its edit.
 		private void z3(object sender, EventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.z3");
+			_btn_dummy.Focus();
 		}
 
 		// .4.Designer.cs:909 (_tbx_multi_account_date KeyPress)
 		private void wp(object sender, KeyPressEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.wp");
+			TextBox_KeyPress(sender, e);
 		}
 
 		// .8.Designer.cs:468 (discount tooltip Popup)
@@ -288,34 +322,38 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.kyn");
 		}
 
-		// .8.cs:919 (calendar FormClosed)
-		private void kyd(object sender, FormClosedEventArgs e)
-		{
-			throw new NotSupportedException("FormAccount.kyd");
-		}
-
 		// .8.cs:943 (spec sheet print setting FormClosed)
 		private void c(object sender, FormClosedEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.c");
+			frm_printsetting_specsheet.Dispose();
 		}
 
-		// .9.cs:100 (fee item drop-down FormClosed)
+		// .9.cs:100 (fee item drop-down FormClosed): the fees of the category's chosen item.
 		private void DropDownItems_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.DropDownItems_FormClosed");
+			SetKamoku(kuy, Conversions.ToInteger(frm_item.ret));
 		}
 
-		// .6.designer.cs:523 (onset date calendar FormClosed; the piece names it g, which the namespace g hides)
+		// .6.designer.cs:523 (onset date calendar FormClosed; the piece names it g, which the namespace g hides): the picked day.
 		private void FirstDateCalendar_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.FirstDateCalendar_FormClosed");
+			FormCalendar calendar = (FormCalendar)sender;
+			if (calendar.is_select)
+			{
+				_tbx_onsetdate1_pf.Text = calendar.tbx.Text;
+			}
+			calendar.Dispose();
 		}
 
-		// .6.designer.cs:541 (onset date calendar FormClosed)
+		// .6.designer.cs:541 (second onset date calendar FormClosed)
 		private void F(object sender, FormClosedEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.F");
+			FormCalendar calendar = (FormCalendar)sender;
+			if (calendar.is_select)
+			{
+				_tbx_onsetdate2_pf.Text = calendar.tbx.Text;
+			}
+			calendar.Dispose();
 		}
 
 		// .4.cs:1160: the constructor's designer call, made (in the VB order) after the fields have their starting values.
@@ -342,40 +380,68 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.wmu");
 		}
 
-		// .4.cs:1238 (ReturnToSpecList: may the screen be left)
+		// .4.cs:1238 (ReturnToSpecList: may the screen be left; the same question as the main window's customer buttons ask)
 		private bool wov()
 		{
-			throw new NotSupportedException("FormAccount.wov");
+			return wb();
 		}
 
-		// .4.cs:1240 (ReturnToSpecList)
+		// .4.cs:1240 (ReturnToSpecList): the spec the screen holds is let go (J).
 		private void wE()
 		{
-			throw new NotSupportedException("FormAccount.wE");
+			J(kuf.spec_id);
 		}
 
-		// .4.cs:1277, .8.cs:505 (before FormHiding is raised)
+		// .4.cs:1277, .8.cs:505 (before FormHiding is raised): the calendar and the item drop-down the screen opened close with it.
 		private void wnz()
 		{
-			throw new NotSupportedException("FormAccount.wnz");
+			if (frm_calendar != null)
+			{
+				frm_calendar.Close();
+			}
+			if (frm_item != null)
+			{
+				frm_item.Close();
+			}
+			kxn.Stop();
 		}
 
-		// .5.Designer.cs:103,157,194 (after a discount/deposit entry)
+		// .5.Designer.cs:103,157,194 (after a discount/deposit entry): the amount billed, the owner's share.
 		private void wnp()
 		{
-			throw new NotSupportedException("FormAccount.wnp");
+			kta = wmb();
 		}
 
-		// .5.Designer.cs:104,158,195,336 (recalculation)
+		// .5.Designer.cs:104,158,195,336 (recalculation): the payment split as its choice says, and the amounts shown.
 		private void wnq()
 		{
-			throw new NotSupportedException("FormAccount.wnq");
+			if (_rbtn_payment_cashall.Checked)
+			{
+				ktb = kta;
+				ktc = 0;
+			}
+			else if (_rbtn_payment_creditcardall.Checked)
+			{
+				ktb = 0;
+				ktc = kta;
+			}
+			else if (_rbtn_payment_none.Checked)
+			{
+				ktb = 0;
+				ktc = 0;
+			}
+			string format = (string)global::g.kk.yie();
+			_lbl_bill_result.Text = kta.ToString(format);
+			_lbl_payment_cash.Text = ktb.ToString(format);
+			_lbl_payment_creditcard.Text = ktc.ToString(format);
+			_lbl_payment_result.Text = (ktb + ktc + ksw).ToString(format);
+			_lbl_remain_result.Text = (kta - ktb - ktc - ksw).ToString(format);
 		}
 
-		// .5.cs:220
+		// .5.cs:220 (after the fee display type is chosen): the fees shown again.
 		private void wox()
 		{
-			throw new NotSupportedException("FormAccount.wox");
+			a(kuw);
 		}
 
 		// .6.cs:138
@@ -414,28 +480,42 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.G");
 		}
 
-		// .6.designer.cs:417, .7.cs:87 (insurance fields reset)
+		// .6.designer.cs:417, .7.cs:87: the spec's insurance data (kuf) on the screen, and the amounts again.
 		private void v()
 		{
-			throw new NotSupportedException("FormAccount.v");
+			_lbl_ins_planname.Text = kuf.ins_planname;
+			_lbl_ins_no.Text = kuf.ins_no;
+			_lbl_approval_no.Text = kuf.approval_no;
+			_tbx_diagnosis1_anicom_ipet.Text = kuf.diagnosis1;
+			_tbx_diagnosis2_anicom_ipet.Text = kuf.diagnosis2;
+			_tbx_diagnosis1_pf.Text = kuf.diagnosis1;
+			_tbx_onsetdate1_pf.Text = kuf.onset_date1;
+			_tbx_diagnosis2_pf.Text = kuf.diagnosis2;
+			_tbx_onsetdate2_pf.Text = kuf.onset_date2;
+			_tbx_outpatient_count.Text = Conversions.ToString(kuf.outpatient_count);
+			_tbx_inpatient_count.Text = Conversions.ToString(kuf.inpatient_count);
+			_tbx_op_count.Text = Conversions.ToString(kuf.op_count);
+			_cbx_ins.Checked = kuf.is_use;
+			wnp();
+			wnq();
 		}
 
-		// .6.designer.cs:449 (detail count)
+		// .6.designer.cs:449 (detail count): the rows of the detail list.
 		private int wlw()
 		{
-			throw new NotSupportedException("FormAccount.wlw");
+			return _c1fg_spec_detail.Rows.Count - _c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .6.designer.cs:465, .8.cs:556 (first amount, insurance upper limit)
+		// .6.designer.cs:465, .8.cs:556 (first amount): the insurance's share.
 		private int wmd()
 		{
-			throw new NotSupportedException("FormAccount.wmd");
+			return CalculateInsuranceAmount(kuf.is_use);
 		}
 
-		// .6.designer.cs:475 (second amount)
+		// .6.designer.cs:475 (second amount): the owner's share, the subtotal less the discount, the points used and the insurance's share.
 		private int wmb()
 		{
-			throw new NotSupportedException("FormAccount.wmb");
+			return Convert.ToInt32(ksn - kuf.pt_use) - kso - wmd();
 		}
 
 		// .7.Designer.cs:409
@@ -489,7 +569,7 @@ namespace EvviZo
 		// .7.cs:45 (attending of the insurance spec)
 		private string q()
 		{
-			throw new NotSupportedException("FormAccount.q");
+			return _cbbx_attending.Text;
 		}
 
 		// .8.cs:861
@@ -504,10 +584,15 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.wlu");
 		}
 
-		// .5.cs:338,654
+		// .5.cs:338,654 (Activated, and the detail list's own column sort cancelled): the details in the order of their group.
 		private void I()
 		{
-			throw new NotSupportedException("FormAccount.I");
+			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_spec_detail;
+			if (grid.Rows.Count <= grid.Rows.Fixed)
+			{
+				return;
+			}
+			grid.Sort(C1.Win.C1FlexGrid.SortFlags.Ascending, grid.Cols.IndexOf((string)global::g.kk.yiw()));
 		}
 
 		// .7.cs:91
@@ -543,13 +628,22 @@ namespace EvviZo
 		// .4.cs:1367 (items of a fee category)
 		private System.Collections.Generic.List<string[]> a(int p0)
 		{
-			throw new NotSupportedException("FormAccount.a");
+			return SetCategory(p0);
 		}
 
-		// .4.cs:1390, .5.cs:96
+		// .4.cs:1390, .5.cs:96: the chosen fees in the fee list (none while no fee is chosen).
 		private void a(System.Data.DataRow[] p0)
 		{
-			throw new NotSupportedException("FormAccount.a");
+			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_contents;
+			grid.Rows.Count = grid.Rows.Fixed;
+			if (p0 == null)
+			{
+				return;
+			}
+			foreach (System.Data.DataRow row in p0)
+			{
+				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed);
+			}
 		}
 
 		// .6.cs:229
@@ -574,6 +668,14 @@ namespace EvviZo
 		private System.Drawing.Printing.Margins a(string p0, System.Drawing.Printing.PrintDocument p1, double p2)
 		{
 			throw new NotSupportedException("FormAccount.a");
+		}
+
+		// .Buttons.cs Pay (after the account's certificate): the account written as a sale. The pieces hold parts of its
+		// statements (BuildSalesDetailInsertSql, UpdateCustomerAmount, ExecuteSpecStatement), all hidden text; it comes
+		// only after the spec's details have been read from the tables.
+		private void SaveAccount()
+		{
+			throw new NotSupportedException("FormAccount.SaveAccount");
 		}
 
 		// .9.cs:88
@@ -629,17 +731,17 @@ namespace EvviZo
 			get { return components; }
 		}
 
-		// Controls the pieces name by their short names whose control in FormAccount.Designer.cs is not
-		// evident from the code: .5.Designer.cs:109 (change amount), .7.cs:727 and .7.Designer.cs:536 (remains),
-		// .7.Designer.cs:480,487 (copied texts), .8.cs:604 (amount).
-		private Control uyd { get { throw new NotSupportedException("FormAccount.uyd"); } }
+		// Controls the pieces name by their short names: the remains (.5.Designer.cs:109, coloured while something remains),
+		// the payment label and its copy in the payment edit panel (.7.Designer.cs:480,487), the amount of the deposit
+		// entry (.8.cs:604). The balances of .7.cs:727 and .7.Designer.cs:536 are not evident from the code.
+		private Control uyd { get { return _lbl_remain_result; } }
 		private Control uyk { get { throw new NotSupportedException("FormAccount.uyk"); } }
 		private Control x1 { get { throw new NotSupportedException("FormAccount.x1"); } }
-		private Control xI { get { throw new NotSupportedException("FormAccount.xI"); } }
-		private Control xU { get { throw new NotSupportedException("FormAccount.xU"); } }
-		private Control xY { get { throw new NotSupportedException("FormAccount.xY"); } }
-		private Control xp { get { throw new NotSupportedException("FormAccount.xp"); } }
-		private Control xv { get { throw new NotSupportedException("FormAccount.xv"); } }
+		private Control xI { get { return kqp; } }
+		private Control xU { get { return kqg; } }
+		private Control xY { get { return kqq; } }
+		private Control xp { get { return kqj; } }
+		private Control xv { get { return _tbx_payback_withdrawal_amount; } }
 
 		// The names FormAccount.9.cs (Accessors) gives the fields of the print setting forms, the FormHiding
 		// delegate and the fee item drop-down.
@@ -699,22 +801,26 @@ namespace EvviZo
 				Accessors.SetDropDownItems(form, value);
 			}
 
-			// .7.cs:249 (ShowPrintForm_Receipt_Deposit_Withdrawal)
+			// .7.cs:249 (ShowPrintForm_Receipt_Deposit_Withdrawal): the receipt of the deposit, numbered (kyd).
 			internal static void bbyl(FormAccount form, bool is_copies)
 			{
-				throw new NotSupportedException("FormAccount.Ф.bbyl");
+				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
+				dlg.gcw = DialogPrintSettingBillReceipt.PrintMode.Deposit;
+				form.kyd(dlg);
 			}
 
 			// .7.cs:370 (ShowPrintForm_Bill)
 			internal static void υ(FormAccount form, bool is_copies, bool is_feeburden)
 			{
-				throw new NotSupportedException("FormAccount.Ф.υ(bill)");
+				form.a(new DialogPrintSettingBillReceipt());
 			}
 
-			// .7.cs:481 (ShowPrintForm_Receipt_Normal)
+			// .7.cs:481 (ShowPrintForm_Receipt_Normal): the account's receipt under its sequential number.
 			internal static void υ(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
 			{
-				throw new NotSupportedException("FormAccount.Ф.υ(receipt)");
+				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
+				dlg.gcy = form.kyd(sequential_no);
+				form.PrintAccountReceipt(dlg);
 			}
 		}
 	}

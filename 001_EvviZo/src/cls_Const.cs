@@ -3,9 +3,10 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// The readable constants of the accounting print and log code (FormAccount.8.cs): printer setting section,
-	/// path and file name parts, date formats, log markers. Their text is not in this tree; until it is written
-	/// from the callers each refuses, as the members of FormAccount.Missing.cs do.
+	/// The constants of the accounting print and log code (FormAccount.8.cs): printer setting section, path and
+	/// file name parts, date formats, log markers. The readable ones are written from their callers (the log E
+	/// writes: the Log folder, a file named by the time, its date line and end mark); the short generated names
+	/// (pl, w4, s, cl, yv) are hidden text and refuse.
 	/// </summary>
 	internal static class cls_Const
 	{
@@ -13,13 +14,13 @@ namespace EvviZo
 		internal static string w4 { get { throw new NotSupportedException("cls_Const.w4"); } }
 		internal static string s { get { throw new NotSupportedException("cls_Const.s"); } }
 		internal static string cl { get { throw new NotSupportedException("cls_Const.cl"); } }
-		internal static string txt { get { throw new NotSupportedException("cls_Const.txt"); } }
-		internal static string Dir_Log { get { throw new NotSupportedException("cls_Const.Dir_Log"); } }
-		internal static string ymdhms { get { throw new NotSupportedException("cls_Const.ymdhms"); } }
-		internal static string yMd { get { throw new NotSupportedException("cls_Const.yMd"); } }
-		internal static string yMdHms { get { throw new NotSupportedException("cls_Const.yMdHms"); } }
-		internal static string sHms { get { throw new NotSupportedException("cls_Const.sHms"); } }
-		internal static string REC_END { get { throw new NotSupportedException("cls_Const.REC_END"); } }
+		internal const string txt = ".txt";
+		internal const string Dir_Log = "\\Log";
+		internal const string ymdhms = "yyyyMMddHHmmss";
+		internal const string yMd = "yyyy/MM/dd";
+		internal const string yMdHms = "yyyy/MM/dd HH:mm:ss";
+		internal const string sHms = "_";
+		internal const string REC_END = "[END]";
 		internal static string yv { get { throw new NotSupportedException("cls_Const.yv"); } }
 	}
 }

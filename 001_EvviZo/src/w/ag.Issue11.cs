@@ -42,16 +42,18 @@ namespace w
 		}
 
 		// The texts of the accounting print and the journal tool launch (FormAccount.8.cs,
-		// which names w.ag cls_Glb). They have no body in this tree yet; they refuse until written from their callers.
+		// which names w.ag cls_Glb). Those of the insurance calculation's message are written; the rest refuse until
+		// written from their callers.
 		internal static string const_Landscape { get { throw new System.NotSupportedException("w.ag.const_Landscape"); } }
 		internal static string const_Color { get { throw new System.NotSupportedException("w.ag.const_Color"); } }
-		internal static string const_vbInformation { get { throw new System.NotSupportedException("w.ag.const_vbInformation"); } }
+		internal static string const_vbInformation { get { return "情報"; } }
 		internal static string const_RenewaSigaiSosin890 { get { throw new System.NotSupportedException("w.ag.const_RenewaSigaiSosin890"); } }
 		internal static string const_RenewaSsLogFolderGenzaiHozonchu { get { throw new System.NotSupportedException("w.ag.const_RenewaSsLogFolderGenzaiHozonchu"); } }
 		internal static string const_RenewaSsLogFolderGenArea { get { throw new System.NotSupportedException("w.ag.const_RenewaSsLogFolderGenArea"); } }
 		internal static string const_RenewaSsInsert { get { throw new System.NotSupportedException("w.ag.const_RenewaSsInsert"); } }
 		internal static string const_RenewaSsSousin { get { throw new System.NotSupportedException("w.ag.const_RenewaSsSousin"); } }
-		internal static string const_RenewaSsInsCutsol { get { throw new System.NotSupportedException("w.ag.const_RenewaSsInsCutsol"); } }
+		// FormAccount.8.cs:587: the head of the message when the insurance calculation result cannot be shown.
+		internal static string const_RenewaSsInsCutsol { get { return "保険の計算結果を表示できません。"; } }
 		internal static string const_RenewaSsErrOsErrorRenewaHimoto { get { throw new System.NotSupportedException("w.ag.const_RenewaSsErrOsErrorRenewaHimoto"); } }
 		internal static string const_RenewaAaaBbbMakeNuri { get { throw new System.NotSupportedException("w.ag.const_RenewaAaaBbbMakeNuri"); } }
 		internal static string const_RenewaAaaBbbMikanNuri { get { throw new System.NotSupportedException("w.ag.const_RenewaAaaBbbMikanNuri"); } }

@@ -12,22 +12,31 @@ namespace w
 			throw new NotSupportedException("w.e.c");
 		}
 
-		// FormAccount.4.cs:1216 (ReturnToHome)
+		// FormAccount.4.cs:1216 (ReturnToHome): a notice shown for the screen being left goes away with it, as on the
+		// other screens' way back (h).
 		internal static void b()
 		{
-			throw new NotSupportedException("w.e.b");
+			BeforeModeChange();
 		}
 
-		// FormAccount.4.cs:1217 (ReturnToHome)
+		// FormAccount.4.cs:1217 (ReturnToHome), FormAccount.7.Designer.cs:333 (the sub display's colours): a second
+		// screen, the customer's, is connected.
 		internal static bool xhn()
 		{
-			throw new NotSupportedException("w.e.xhn");
+			return System.Windows.Forms.Screen.AllScreens.Length > 1;
 		}
 
-		// FormAccount.4.cs:1219 (ReturnToHome)
+		// FormAccount.4.cs:1219 (ReturnToHome): the sub displays the accounting showed close.
 		internal static void d()
 		{
-			throw new NotSupportedException("w.e.d");
+			System.Windows.Forms.FormCollection forms = System.Windows.Forms.Application.OpenForms;
+			for (int i = forms.Count - 1; i >= 0; i--)
+			{
+				if (forms[i] is EvviZo.DialogSubDispMini)
+				{
+					forms[i].Close();
+				}
+			}
 		}
 
 		// FormAccount.7.Designer.cs:315 (a value sent on)

@@ -1,0 +1,359 @@
+using System;
+using System.Data;
+using System.Windows.Forms;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	// The handlers of the screen's buttons and boxes that no piece holds (FormAccount.Init.cs joins them). Each does what its
+	// control's name says with the pieces' own members and dialogs.
+	public partial class FormAccount
+	{
+		// 精算
+		private void btn_pay_Click(object sender, EventArgs e)
+		{
+			Pay();
+		}
+
+		// 会計の確定: 明細があり負担額が負でないことを確かめ (w.ae の登録と同じ確認)、会計の内容を確かめてから書く
+		private void Pay()
+		{
+			if (!ConfirmAccount())
+			{
+				return;
+			}
+			string message = "";
+			if (!CheckDetailCount(ref message))
+			{
+				MessageBox.Show(message + (string)global::g.kk.asbi(), (string)global::g.kk.asbj(), MessageBoxButtons.OK, MessageBoxIcon.Information);
+				return;
+			}
+			if (!CheckNegativeAmounts(ref message))
+			{
+				MessageBox.Show(message + (string)global::g.kk.asbk(), (string)global::g.kk.asbl(), MessageBoxButtons.OK, MessageBoxIcon.Information);
+				return;
+			}
+			if (kul && !wmj())
+			{
+				return;
+			}
+			DialogAccountCertificate certificate = new DialogAccountCertificate(kta, kta - ktb - ktc - ksw, ktb + ktc, ktb, ktc, _cbbx_payment_creditcardcorp.Text, _tbx_account_date.Text, _cbbx_cashier.Text, kuf.pt_use);
+			if (certificate.ShowDialog(this) == DialogResult.OK)
+			{
+				SaveAccount();
+			}
+		}
+
+		// ポイント
+		private void btn_point_Click(object sender, EventArgs e)
+		{
+			ShowPointDialog();
+		}
+
+		// 現在・今回付与・サービス・使用のポイントを確かめ、サービスと使用を明細書の保険データに戻して計算し直す
+		private void ShowPointDialog()
+		{
+			DialogPoint dialog = new DialogPoint(kxi, kuf.pt, kuf.pt_service, kuf.pt_use);
+			if (dialog.ShowDialog(this) != DialogResult.OK)
+			{
+				return;
+			}
+			kuf.pt_service = dialog.pt_service;
+			kuf.pt_use = dialog.ret_use;
+			wnp();
+			wnq();
+		}
+
+		// 保険の設定: 明細書の保険会社の画面を開く (登録すると SetSpecInsurance で戻る)
+		private void btn_ins_setting_Click(object sender, EventArgs e)
+		{
+			string date = _tbx_consultdate.Text;
+			switch (global::w.e.GetInsType(kuf.ins_plancode))
+			{
+				case global::w.ac.InsuranceType.Anicom:
+					new DialogInsAnicom(kuf, kub, date, date, false).ShowDialog(this);
+					break;
+				case global::w.ac.InsuranceType.IPet:
+					new DialogInsIPet(kuf, kyd(kuf.ins_no), date, date, kuf.is_use).ShowDialog(this);
+					break;
+			}
+		}
+
+		// 領収書: 写し・領収書番号・但し書きを選んで印刷する
+		private void btn_print_receipt_Click(object sender, EventArgs e)
+		{
+			frm_printsetting_receipt = new FormPrintSettingReceipt(FormPrintSettingReceipt.ReceiptType.Normal, false);
+			if (frm_printsetting_receipt.ShowDialog(this) == DialogResult.OK)
+			{
+				ShowPrintForm_Receipt_Normal(frm_printsetting_receipt.cbx_copies.Checked, frm_printsetting_receipt.tbx_receipt_no.Text, Conversions.ToString(frm_printsetting_receipt.sequential_no), frm_printsetting_receipt.cbbx_receipt_proviso.Text);
+			}
+		}
+
+		// 預り金の精算の領収書
+		private void btn_print_receipt_withdrawal_Click(object sender, EventArgs e)
+		{
+			frm_printsetting_receipt = new FormPrintSettingReceipt(FormPrintSettingReceipt.ReceiptType.DepositWithdrawal, true);
+			if (frm_printsetting_receipt.ShowDialog(this) == DialogResult.OK)
+			{
+				ShowPrintForm_Receipt_Deposit_Withdrawal(frm_printsetting_receipt.cbx_copies.Checked);
+			}
+		}
+
+		// 請求書: 写しと負担割合を選んで印刷する
+		private void btn_print_bill_Click(object sender, EventArgs e)
+		{
+			frm_printsetting_bill = new FormPrintSettingBill();
+			if (frm_printsetting_bill.ShowDialog(this) == DialogResult.OK)
+			{
+				ShowPrintForm_Bill(frm_printsetting_bill.cbx_copies.Checked, frm_printsetting_bill.cbx_feeburden.Checked);
+			}
+		}
+
+		// 明細書
+		private void btn_print_specsheet_Click(object sender, EventArgs e)
+		{
+			ShowPrintSettingSpecSheet(false);
+		}
+
+		// 明細書の印刷設定 (setting_only: 設定だけで印刷しない); 閉じると c で片付ける
+		private void ShowPrintSettingSpecSheet(bool setting_only)
+		{
+			FormPrintSettingSpecSheet.KarteButton karte = new FormPrintSettingSpecSheet.KarteButton();
+			karte.KarteNo = kub.aao;
+			frm_printsetting_specsheet = new FormPrintSettingSpecSheet(karte, null, setting_only, "", "");
+			frm_printsetting_specsheet.Show(this);
+		}
+
+		// 日付の入力欄の下にカレンダーを出す
+		private void btn_onsetdate1_calender_Click(object sender, EventArgs e)
+		{
+			ShowCalendarForFirstDate(_tbx_onsetdate1_pf);
+		}
+
+		private void btn_onsetdate2_calender_Click(object sender, EventArgs e)
+		{
+			ShowCalendarForSecondDate(_tbx_onsetdate2_pf);
+		}
+
+		private void btn_paydate_Click(object sender, EventArgs e)
+		{
+			SetTextBox_DateTime(_tbx_account_date);
+		}
+
+		private void btn_consultdate_Click(object sender, EventArgs e)
+		{
+			SetTextBox_DateTime(_tbx_consultdate);
+		}
+
+		private void btn_bill_date_Click(object sender, EventArgs e)
+		{
+			SetTextBox_DateTime(_tbx_bill_date);
+		}
+
+		private void btn_bill_limitdate_Click(object sender, EventArgs e)
+		{
+			SetTextBox_DateTime(_tbx_bill_limitdate);
+		}
+
+		private void btn_receipt_date_Click(object sender, EventArgs e)
+		{
+			SetTextBox_DateTime(_tbx_receipt_date);
+		}
+
+		private void btn_payback_withdrawal_date_Click(object sender, EventArgs e)
+		{
+			SetTextBox_DateTime(_tbx_payback_withdrawal_date);
+		}
+
+		// 発症日に今日・昨日を入れる
+		private void btn_set_today1_Click(object sender, EventArgs e)
+		{
+			_tbx_onsetdate1_pf.Text = DateTime.Today.ToString(global::g.kk.ydn());
+		}
+
+		private void btn_set_yesterday1_Click(object sender, EventArgs e)
+		{
+			_tbx_onsetdate1_pf.Text = DateTime.Today.AddDays(-1).ToString(global::g.kk.ydn());
+		}
+
+		private void btn_set_today2_Click(object sender, EventArgs e)
+		{
+			_tbx_onsetdate2_pf.Text = DateTime.Today.ToString(global::g.kk.ydn());
+		}
+
+		private void btn_set_yesterday2_Click(object sender, EventArgs e)
+		{
+			_tbx_onsetdate2_pf.Text = DateTime.Today.AddDays(-1).ToString(global::g.kk.ydn());
+		}
+
+		// 請求日を今日に
+		private void btn_bill_today_Click(object sender, EventArgs e)
+		{
+			_tbx_bill_date.Text = DateTime.Today.ToString(global::g.kk.ydn());
+		}
+
+		// 診察日を一日先・前へ
+		private void btn_consult_date_next_Click(object sender, EventArgs e)
+		{
+			MoveConsultDate(1);
+		}
+
+		private void btn_consult_date_prev_Click(object sender, EventArgs e)
+		{
+			MoveConsultDate(-1);
+		}
+
+		private void MoveConsultDate(int days)
+		{
+			DateTime date;
+			if (DateTime.TryParse(_tbx_consultdate.Text, out date))
+			{
+				_tbx_consultdate.Text = date.AddDays(days).ToString(global::g.kk.ydn());
+			}
+		}
+
+		// 病名の一覧から選ぶ (DialogSalesEditDiagnosis の同じ名前のボタンと同じ)
+		private void btn_diagnosis_Click(object sender, EventArgs e)
+		{
+			TextBox tbx1 = _tbx_diagnosis1_anicom_ipet;
+			TextBox tbx2 = _tbx_diagnosis2_anicom_ipet;
+			new DialogDiagnosisList(true, ref tbx1, ref tbx2).ShowDialog(this);
+		}
+
+		private void btn_diagnosis1_pf_Click(object sender, EventArgs e)
+		{
+			TextBox tbx = _tbx_diagnosis1_pf;
+			new DialogDiagnosisList(ref tbx).ShowDialog(this);
+		}
+
+		private void btn_diagnosis2_pf_Click(object sender, EventArgs e)
+		{
+			TextBox tbx = _tbx_diagnosis2_pf;
+			new DialogDiagnosisList(ref tbx).ShowDialog(this);
+		}
+
+		// 値引の入力を金額と率で切り替える (率のときは小計に対する割合)
+		private void btn_change_discountmethod_Click(object sender, EventArgs e)
+		{
+			ktn = !ktn;
+			_tbx_discount.Text = Conversions.ToString(ktn ? ksp : kso);
+		}
+
+		// 保険の 1 ページ目と 2 ページ目
+		private void btn_next_prev_Click(object sender, EventArgs e)
+		{
+			_pnl_insdata_page1.Visible = !_pnl_insdata_page1.Visible;
+			_gbx_insdata_page2.Visible = !_pnl_insdata_page1.Visible;
+		}
+
+		// 料金の一覧とセットの一覧
+		private void btn_setspec_Click(object sender, EventArgs e)
+		{
+			_pnl_set_contents.Visible = !_pnl_set_contents.Visible;
+			_pnl_contentslist.Visible = !_pnl_set_contents.Visible;
+		}
+
+		// 明細の並べ替え
+		private void btn_sort_spec_detail_Click(object sender, EventArgs e)
+		{
+			I();
+		}
+
+		// 写した明細 (c8) を確かめて明細の終わりに足す
+		private void btn_paste_spec_Click(object sender, EventArgs e)
+		{
+			if (!kup)
+			{
+				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(this);
+				return;
+			}
+			if (new DialogSpecDetailCopyPaste(1, spec_detail_copy_itemlist.Count).ShowDialog(this) != DialogResult.Yes)
+			{
+				return;
+			}
+			foreach (object[] cells in spec_detail_copy_itemlist)
+			{
+				_c1fg_spec_detail.AddItem(cells, _c1fg_spec_detail.Rows.Count, 0);
+			}
+			wnp();
+			wnq();
+		}
+
+		// 前回の会計 (woi) を確かめて明細に足す; 前回が無ければ何もしない
+		private void btn_do_lastspec_Click(object sender, EventArgs e)
+		{
+			DataTable last = woi(kuc.w);
+			if (last.Rows.Count == 0)
+			{
+				return;
+			}
+			if (new DialogSpecDetailLastDo(Conversions.ToInteger(last.Rows[0][0]), kub.aao).ShowDialog(this) != DialogResult.Yes)
+			{
+				return;
+			}
+			_c1fg_spec_detail.AddItem(last.Rows[0].ItemArray, _c1fg_spec_detail.Rows.Count, 0);
+			wnp();
+			wnq();
+		}
+
+		// 選んだ明細を消す
+		private void btn_del_select_Click(object sender, EventArgs e)
+		{
+			if (_c1fg_spec_detail.Row < _c1fg_spec_detail.Rows.Fixed)
+			{
+				return;
+			}
+			_c1fg_spec_detail.RemoveItem(_c1fg_spec_detail.Row);
+			wnp();
+			wnq();
+		}
+
+		// 明細を全て消す (UserCtrlEkarteAccount の同じボタンと同じ確認)
+		private void btn_del_all_Click(object sender, EventArgs e)
+		{
+			if (MessageBox.Show("スペック詳細一時リストを全て取消しますか？", "詳細削除", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+			{
+				return;
+			}
+			_c1fg_spec_detail.Rows.Count = _c1fg_spec_detail.Rows.Fixed;
+			wnp();
+			wnq();
+		}
+
+		// 明細書の追加: このペットの次のシート (LoadAccountList が最初のシートを作るのと同じ)
+		private void btn_add_spec_Click(object sender, EventArgs e)
+		{
+			FormAccount.AccountDataSet item = default(FormAccount.AccountDataSet);
+			item.pet_id = kue.w;
+			item.karte_no = kue.aao;
+			item.visitor_id = -1;
+			item.spec_id = -1;
+			item.sheet_no = kui.FindAll(x => x.pet_id == kue.w).Count + 1;
+			item.ds_spec_ins = CreateSpecIns(item.sheet_no);
+			kui.Add(item);
+		}
+
+		// 預り金の返金・引出
+		private void btn_payback_withdrawal_Click(object sender, EventArgs e)
+		{
+			wno();
+		}
+
+		// 保険を使う
+		private void cbx_ins_CheckedChanged(object sender, EventArgs e)
+		{
+			kuf.is_use = _cbx_ins.Checked;
+			wnp();
+			wnq();
+		}
+
+		// 未収を損金にするのは確認 (ライセンスのあるときだけ OK) のうえ
+		private void cbx_loss_unpaid_CheckedChanged(object sender, EventArgs e)
+		{
+			if (_cbx_loss_unpaid.Checked && new DialogUnpaidLossWarning().ShowDialog(this) != DialogResult.OK)
+			{
+				_cbx_loss_unpaid.Checked = false;
+			}
+		}
+	}
+}
