@@ -15,19 +15,30 @@ namespace EvviZo
 		// .cs:75
 		private void SetComment()
 		{
-			throw new NotSupportedException("DialogEkarteMedicalMemo.SetComment");
+			// The memo's template phrases.
+			GetCommentTemplate();
 		}
 
 		// .cs:77,116
 		private void SetMedicalGrid()
 		{
-			throw new NotSupportedException("DialogEkarteMedicalMemo.SetMedicalGrid");
+			// The phrase masters are read once; each group's tab lists its categories.
+			if (_dtMemoCategory.Rows.Count == 0)
+			{
+				GetMedicalMemoMaster();
+			}
+			SetCategoryGrid(c1fg_cc_category, _grp_id_cc);
+			SetCategoryGrid(c1fg_sx_category, _grp_id_sx);
+			SetCategoryGrid(c1fg_diag_category, _grp_id_diag);
+			SetCategoryGrid(c1fg_treat_category, _grp_id_treat);
 		}
 
 		// .cs:78
 		private void InitMedicineInput()
 		{
-			throw new NotSupportedException("DialogEkarteMedicalMemo.InitMedicineInput");
+			// The pet's doses so far, and the medicines of every efficacy.
+			GetMedicineKaisu();
+			SetEfficacyTypeAll();
 		}
 
 		// .cs:142 (the memo insert)
@@ -39,13 +50,26 @@ namespace EvviZo
 		// .cs:490
 		private void SetMedicineList()
 		{
-			throw new NotSupportedException("DialogEkarteMedicalMemo.SetMedicineList");
+			// The medicines of the chosen efficacy (all for the first entry).
+			DataRow[] rows = cbbx_efficacy_type.SelectedIndex <= 0
+				? _DataCommentTemplate.Select(null, modMain.MEDICINE_EFFICACY)
+				: _DataCommentTemplate.Select(modMain.MEDICINE_EFFICACY + " = '" + cbbx_efficacy_type.Text.Replace("'", "''") + "'", modMain.MEDICINE_EFFICACY);
+			c1fg_medicine_list.Rows.Count = c1fg_medicine_list.Rows.Fixed;
+			foreach (DataRow row in rows)
+			{
+				c1fg_medicine_list.AddItem(row.ItemArray);
+			}
 		}
 
 		// .cs:508,526
 		private void SetEfficacyTypeItems(List<string> items)
 		{
-			throw new NotSupportedException("DialogEkarteMedicalMemo.SetEfficacyTypeItems");
+			cbbx_efficacy_type.Items.Clear();
+			cbbx_efficacy_type.Items.AddRange(items.ToArray());
+			if (cbbx_efficacy_type.Items.Count > 0)
+			{
+				cbbx_efficacy_type.SelectedIndex = 0;
+			}
 		}
 	}
 }

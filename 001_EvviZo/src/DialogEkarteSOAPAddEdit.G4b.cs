@@ -1345,6 +1345,7 @@ namespace EvviZo
 
 		private void __n5feceb66ffc86f38d952786c(object sender, EventArgs e)
 		{
+			SaveSoap();
 		}
 
 		private void V(object sender, KeyPressEventArgs e)
@@ -1369,6 +1370,7 @@ namespace EvviZo
 
 		private void __n4e07408562bedb8b60ce05c1(object sender, EventArgs e)
 		{
+			SaveSoap();
 		}
 
 		private void F5(object sender, EventArgs e)

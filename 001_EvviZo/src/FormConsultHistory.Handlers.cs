@@ -130,10 +130,17 @@ namespace EvviZo
 
 		private void BtnConsultHistoryCancel_Click(object sender, EventArgs e)
 		{
+			// Cancel leaves the karte as close does: nothing is held open to throw away.
+			BtnConsultHistoryClose_Click(sender, e);
 		}
 
 		private void BtnConsultHistoryClose_Click(object sender, EventArgs e)
 		{
+			// Back to the customer screen, which both openers of the karte (reception, customer
+			// screen) set to the karte's customer.
+			global::w.e.BeforeModeChange();
+			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			zR(sender, e);
 		}
 
 		private void BtnDetail_Clicked(object sender, EventArgs e)
@@ -150,6 +157,7 @@ namespace EvviZo
 
 		private void Btn_Clicked(object sender, EventArgs e)
 		{
+			tab.SelectedTab = tabByoto;
 		}
 
 		private void Button1_Click(object sender, EventArgs e)
@@ -162,14 +170,41 @@ namespace EvviZo
 
 		private void ButtonDetailRep_Click(object sender, EventArgs e)
 		{
+			// The treatment and prescription of the consult of the chosen row, in their dialog.
+			System.Data.DataRow row = SelectedListRow(GrdRep);
+			if (row == null || !global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]);
+			int historyId = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[(string)global::g.kk.ahax()]);
+			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(historyId, date, msz, mta, 0, row);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ButtonDetailSoap_Click(object sender, EventArgs e)
 		{
+			// The SOAP of the chosen row, in its dialog.
+			System.Data.DataRow row = SelectedListRow(GrdSoap);
+			if (row == null || !global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(row);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				F(mta.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
+			}
 		}
 
 		private void ButtonEnlargement_Click(object sender, EventArgs e)
 		{
+			// The list tabs fill the screen, or go back to their place.
+			tab.Dock = tab.Dock == DockStyle.Fill ? DockStyle.None : DockStyle.Fill;
+			tab.BringToFront();
 		}
 
 		private void ButtonKagenitaisaku_Click(object sender, EventArgs e)
@@ -178,10 +213,18 @@ namespace EvviZo
 
 		private void ButtonKarteSoap_Click(object sender, EventArgs e)
 		{
+			// The karte of the day of the chosen SOAP.
+			System.Data.DataRow row = SelectedListRow(GrdSoap);
+			if (row != null)
+			{
+				ShowConsultDay(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
+			}
 		}
 
 		private void ButtonKilo_Click(object sender, EventArgs e)
 		{
+			// The weight is entered with the vital signs of the consult shown.
+			VitalEdit_Click(sender, e);
 		}
 
 		private void ButtonKirokuKakunin_Click(object sender, EventArgs e)
@@ -194,10 +237,37 @@ namespace EvviZo
 
 		private void DeleteRepButton_Click(object sender, EventArgs e)
 		{
+			// Deletes the treatment and prescription of the consult of the chosen row.
+			System.Data.DataRow row = SelectedListRow(GrdRep);
+			if (row == null || !global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			if (MessageBox.Show("選択した処置・処方を削除しますか？", "処置・処方の削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+			{
+				return;
+			}
+			string date = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]);
+			try
+			{
+				DeleteConsultTreatment(row[(string)global::g.kk.ahax()]);
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("処置・処方を削除できませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			F(mta.w, date);
 		}
 
 		private void DeleteSoapButton_Click(object sender, EventArgs e)
 		{
+			// The SOAP of the chosen row goes (wl asks first and reads the day again).
+			System.Data.DataRow row = SelectedListRow(GrdSoap);
+			if (row != null)
+			{
+				wl(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[0]));
+			}
 		}
 
 		private void DropDownClosed(object sender, FormClosedEventArgs e)
@@ -218,22 +288,28 @@ namespace EvviZo
 
 		private void GrdRep_CellChanged(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
 		{
+			// A changed cell of the list is shown again with its row's state.
+			GrdRep.Invalidate();
 		}
 
 		private void GrdRep_DynamicCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
 		{
+			DrawListCell((C1.Win.C1FlexGrid.C1FlexGrid)sender, e);
 		}
 
 		private void GrdRep_KeyUp(object sender, KeyEventArgs e)
 		{
+			ListGridKeyUp(e, ButtonDetailRep_Click, DeleteRepButton_Click);
 		}
 
 		private void GrdSoap_DynamicCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
 		{
+			DrawListCell((C1.Win.C1FlexGrid.C1FlexGrid)sender, e);
 		}
 
 		private void GrdSoap_KeyUp(object sender, KeyEventArgs e)
 		{
+			ListGridKeyUp(e, ButtonDetailSoap_Click, DeleteSoapButton_Click);
 		}
 
 		private void GridByoto_Clicked(object sender, EventArgs e)
@@ -242,10 +318,12 @@ namespace EvviZo
 
 		private void GridRep_Clicked(object sender, EventArgs e)
 		{
+			c1FlexGridRep_SelChange(sender, e);
 		}
 
 		private void GridSoap_Clicked(object sender, EventArgs e)
 		{
+			c1FlexGridSoap_SelChange(sender, e);
 		}
 
 		private void Grid_MouseClick(object sender, MouseEventArgs e)
@@ -254,10 +332,13 @@ namespace EvviZo
 
 		private void PictureDibTitleItemLastTimerTick(object sender, EventArgs e)
 		{
+			// While the button is held the daily karte moves up one step a tick.
+			mzw = ScrollDailyKarte(mzw, -20);
 		}
 
 		private void PictureDibTitleItemNextTimerTick(object sender, EventArgs e)
 		{
+			mzx = ScrollDailyKarte(mzx, 20);
 		}
 
 		private void __nd4735e3a265e16eee03f5971(object sender, PaintEventArgs e)
@@ -266,6 +347,11 @@ namespace EvviZo
 
 		private void addConsultButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			AddConsultDay(karteDateLabel.Text);
 		}
 
 		private void benExamButton_Click(object sender, EventArgs e)
@@ -294,10 +380,14 @@ namespace EvviZo
 
 		private void btnReloadRep_Click(object sender, EventArgs e)
 		{
+			FillListGrid(GrdRep, myp);
+			c1FlexGridRep_SelChange(GrdRep, e);
 		}
 
 		private void btnReloadSoap_Click(object sender, EventArgs e)
 		{
+			FillListGrid(GrdSoap, myl);
+			c1FlexGridSoap_SelChange(GrdSoap, e);
 		}
 
 		private void c1FlexGridByoto_SelChange(object sender, EventArgs e)
@@ -310,10 +400,17 @@ namespace EvviZo
 
 		private void c1FlexGridRep_SelChange(object sender, EventArgs e)
 		{
+			bool chosen = SelectedListRow(GrdRep) != null;
+			btnDetailRep.Enabled = chosen;
+			btnDeleteRep.Enabled = chosen;
 		}
 
 		private void c1FlexGridSoap_SelChange(object sender, EventArgs e)
 		{
+			bool chosen = SelectedListRow(GrdSoap) != null;
+			btnDetailSoap.Enabled = chosen;
+			btnDeleteSoap.Enabled = chosen;
+			btnKarteSoap.Enabled = chosen;
 		}
 
 		private void c1FlexGrid_Clicked(object sender, EventArgs e)
@@ -334,22 +431,27 @@ namespace EvviZo
 
 		private void dD(object sender, EventArgs e)
 		{
+			HideLabelToolTip(sender, e);
 		}
 
 		private void dU(object sender, EventArgs e)
 		{
+			label_EnabledChanged(sender, e);
 		}
 
 		private void dV(object sender, EventArgs e)
 		{
+			label_EnabledChanged(sender, e);
 		}
 
 		private void dailyWebBrowser_DocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs e)
 		{
+			nak(sender, e);
 		}
 
 		private void dailyWebBrowser_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e)
 		{
+			F(sender, e);
 		}
 
 		private void df(object sender, EventArgs e)
@@ -358,14 +460,19 @@ namespace EvviZo
 
 		private void dispHistoryRadio_Click(object sender, EventArgs e)
 		{
+			// The karte of the day is shown again, now with the consults before it.
+			ShowConsultDay(ConsultDay);
 		}
 
 		private void dispOneRadio_Click(object sender, EventArgs e)
 		{
+			// The karte of the day is shown again, now alone.
+			ShowConsultDay(ConsultDay);
 		}
 
 		private void dp(object sender, EventArgs e)
 		{
+			HideLabelToolTip(sender, e);
 		}
 
 		private void eQ(object sender, EventArgs e)
@@ -374,38 +481,114 @@ namespace EvviZo
 
 		private void ekarteAddConsultButton_Click(object sender, EventArgs e)
 		{
+			// The day shown has no consult yet: it gets one.
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			AddConsultDay(ConsultDay);
 		}
 
 		private void ekarteAddConsultTodayButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			AddConsultDay(Microsoft.VisualBasic.DateAndTime.Today.ToString((string)global::g.kk.ydn()));
 		}
 
 		private void ekarteConsultDateGrid_SelChange(object sender, EventArgs e)
 		{
+			if (ekarteConsultDateGrid.Row >= ekarteConsultDateGrid.Rows.Fixed)
+			{
+				ShowConsultDay(ConsultDateOfRow(ekarteConsultDateGrid.Row));
+			}
 		}
 
 		private void ekarteConsultDateNextButton_Click(object sender, EventArgs e)
 		{
+			// The consult dates run oldest first: the next one is the row below.
+			if (ekarteConsultDateGrid.Row >= ekarteConsultDateGrid.Rows.Fixed && ekarteConsultDateGrid.Row < ekarteConsultDateGrid.Rows.Count - 1)
+			{
+				ekarteConsultDateGrid.Row = ekarteConsultDateGrid.Row + 1;
+			}
 		}
 
 		private void ekarteConsultDatePrevButton_Click(object sender, EventArgs e)
 		{
+			if (ekarteConsultDateGrid.Row > ekarteConsultDateGrid.Rows.Fixed)
+			{
+				ekarteConsultDateGrid.Row = ekarteConsultDateGrid.Row - 1;
+			}
 		}
 
 		private void ekarteConsultDateTodayButton_Click(object sender, EventArgs e)
 		{
+			// Today's consult when the pet has one, else today as a day without a consult.
+			string today = Microsoft.VisualBasic.DateAndTime.Today.ToString((string)global::g.kk.ydn());
+			int row = ekarteConsultDateGrid.FindRow(today, ekarteConsultDateGrid.Rows.Fixed, ekarteConsultDateGrid.Cols.Fixed, false, true, false);
+			if (row >= ekarteConsultDateGrid.Rows.Fixed)
+			{
+				ekarteConsultDateGrid.Row = row;
+			}
+			else
+			{
+				ShowConsultDay(today);
+			}
 		}
 
 		private void ekarteConsultHistoryAddSelectDateButton_Click(object sender, EventArgs e)
 		{
+			// A consult on a day chosen from the calendar.
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			FormSelectConsultDay selector = new FormSelectConsultDay();
+			selector.ShowDialog(this);
+			bool chosen = selector.is_ok;
+			string day = selector.selected_day;
+			selector.Dispose();
+			if (chosen)
+			{
+				AddConsultDay(day);
+			}
 		}
 
 		private void ekarteImgAddButton_Click(object sender, EventArgs e)
 		{
+			AddAttachments(ConsultTypeEnum.Img);
 		}
 
 		private void ekarteImgDataRadio_CheckedChanged(object sender, EventArgs e)
 		{
+			// The radio just cleared raises this too: only the checked one filters.
+			RadioButton radio = (RadioButton)sender;
+			if (!radio.Checked)
+			{
+				return;
+			}
+			if (radio == ekarteImgDataAllRadio)
+			{
+				wth();
+			}
+			else if (radio == ekarteImgDataImgRadio)
+			{
+				p(Texts.InfoImg);
+			}
+			else if (radio == ekarteImgDataPdfRadio)
+			{
+				p(Texts.InfoPdf);
+			}
+			else if (radio == ekarteImgDataSchemaRadio)
+			{
+				p(Texts.InfoMemo);
+			}
+			else if (radio == ekarteImgDataMovieRadio)
+			{
+				p(Texts.InfoMov);
+			}
 		}
 
 		private void ekarteKensaAddDropDownButton_Click(object sender, EventArgs e)
@@ -418,50 +601,136 @@ namespace EvviZo
 
 		private void ekarteMedRecAddButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = ConsultDay;
+			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(mta.w, date);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ekarteMemoAddButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = ConsultDay;
+			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(mta.w, FindHistoryId(mta.w, date), date);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ekarteMovieAddButton_Click(object sender, EventArgs e)
 		{
+			AddAttachments(ConsultTypeEnum.Movie);
 		}
 
 		private void ekarteSchemaAddButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = ConsultDay;
+			if (a(FindHistoryId(mta.w, date), mta.w, date))
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ekarteSoapAddButton_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = ConsultDay;
+			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(mta.w, FindHistoryId(mta.w, date));
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ekarteSpecAddButton_Click(object sender, EventArgs e)
 		{
+			// The items of the consult shown go onto the pet's spec (SaveSpec asks about another
+			// PC's lock itself).
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			if (SaveSpec(0, FindHistoryId(mta.w, ConsultDay)))
+			{
+				ShowSpecList();
+			}
 		}
 
 		private void ekarteSpecAllRadio_CheckedChanged(object sender, EventArgs e)
 		{
+			if (((RadioButton)sender).Checked)
+			{
+				ShowSpecList();
+			}
 		}
 
 		private void ekarteSpecDetailGrid_MouseDoubleClick(object sender, MouseEventArgs e)
 		{
+			// The chosen spec opens in the karte's account dialog.
+			int specId = SelectedSpecId();
+			if (specId == -1 || !global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			DialogEkarteAccont dialog = new DialogEkarteAccont(specId, "", msz, mta);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				ShowSpecList();
+			}
 		}
 
 		private void ekarteSpecDetailGrid_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
 		{
+			C1List_OwnerDrawCell(sender, e);
 		}
 
 		private void ekarteSpecSelectComboBox_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			int specId = SelectedSpecId();
+			if (specId != -1)
+			{
+				selectchange_db(specId);
+			}
 		}
 
 		private void ekarteSpecSelectDateRadio_CheckedChanged(object sender, EventArgs e)
 		{
+			if (((RadioButton)sender).Checked)
+			{
+				ShowSpecList();
+			}
 		}
 
 		private void ekarteTreatAddButton_Click(object sender, EventArgs e)
 		{
+			// The dialog finds or makes the consult of the day itself (consult id -1).
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = ConsultDay;
+			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, msz, mta, 0);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ekarteViewerButton_Click(object sender, EventArgs e)
@@ -478,10 +747,13 @@ namespace EvviZo
 
 		private void ektePdfAddButton_Click(object sender, EventArgs e)
 		{
+			AddAttachments(ConsultTypeEnum.Pdf);
 		}
 
 		private void ektePrescriptionAddButton_Click(object sender, EventArgs e)
 		{
+			// Treatment and prescription are entered in one dialog.
+			ekarteTreatAddButton_Click(sender, e);
 		}
 
 		private void fiDropDownButton_MouseClick(object sender, MouseEventArgs e)
@@ -526,14 +798,36 @@ namespace EvviZo
 
 		private void historyGrid_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
 		{
+			DrawListCell((C1.Win.C1FlexGrid.C1FlexGrid)sender, e);
 		}
 
 		private void historyGrid_Paint(object sender, PaintEventArgs e)
 		{
+			// Without consults the list says so.
+			if (historyGrid.Rows.Count <= historyGrid.Rows.Fixed)
+			{
+				TextRenderer.DrawText(e.Graphics, ekarteMsgNonHistoryLabel.Text, historyGrid.Font, historyGrid.ClientRectangle, System.Drawing.SystemColors.GrayText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+			}
 		}
 
 		private void imageDataRadio_Click(object sender, EventArgs e)
 		{
+			if (imageDataAllRadio.Checked)
+			{
+				wth();
+			}
+			else if (imageDataImgRadio.Checked)
+			{
+				p(Texts.InfoImg);
+			}
+			else if (imageDataPdfRadio.Checked)
+			{
+				p(Texts.InfoPdf);
+			}
+			else if (imageDataMovieRadio.Checked)
+			{
+				p(Texts.InfoMov);
+			}
 		}
 
 		private void kenTab_SelectedTabChanged(object sender, EventArgs e)
@@ -562,6 +856,11 @@ namespace EvviZo
 
 		private void lblTerm_Click(object sender, EventArgs e)
 		{
+			// The end of the listed term is picked on the calendar.
+			TextBox date = new TextBox();
+			date.Text = lblEdTerm.Text;
+			new FormCalendar(lblEdTerm.PointToScreen(new System.Drawing.Point(0, lblEdTerm.Height)), ref date).ShowDialog(this);
+			lblEdTerm.Text = date.Text;
 		}
 
 		private void nat(object sender, EventArgs e)
@@ -638,10 +937,20 @@ namespace EvviZo
 
 		private void tab_MeasureTab(object sender, C1.Win.C1Command.MeasureTabEventArgs e)
 		{
+			a(sender, e);
 		}
 
 		private void tab_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// The list of the tab brought up is shown again.
+			if (tab.SelectedTab == tabSoap)
+			{
+				btnReloadSoap_Click(sender, e);
+			}
+			else if (tab.SelectedTab == tabRep)
+			{
+				btnReloadRep_Click(sender, e);
+			}
 		}
 
 		private void typical1Radio_Click(object sender, EventArgs e)
@@ -662,6 +971,7 @@ namespace EvviZo
 
 		private void w4(object sender, KeyPressEventArgs e)
 		{
+			DateTextBox_KeyPress(sender, e);
 		}
 
 		private void wj(object sender, EventArgs e)
@@ -686,6 +996,7 @@ namespace EvviZo
 
 		private void y7(object sender, EventArgs e)
 		{
+			HideLabelToolTip(sender, e);
 		}
 
 		private void yB(object sender, EventArgs e)
@@ -694,6 +1005,7 @@ namespace EvviZo
 
 		private void yF(object sender, EventArgs e)
 		{
+			DateTextBox_Leave(sender, e);
 		}
 
 		private void yJ(object sender, EventArgs e)
@@ -710,6 +1022,7 @@ namespace EvviZo
 
 		private void yQ(object sender, EventArgs e)
 		{
+			label_EnabledChanged(sender, e);
 		}
 
 		private void yR(object sender, EventArgs e)
@@ -746,10 +1059,12 @@ namespace EvviZo
 
 		private void yf(object sender, EventArgs e)
 		{
+			OnWebBrowserElementClick(sender, e);
 		}
 
 		private void yg(object sender, EventArgs e)
 		{
+			DateTextBox_Enter(sender, e);
 		}
 
 		private void yo(object sender, EventArgs e)
@@ -895,6 +1210,7 @@ namespace EvviZo
 
 		private void wq(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
+			a(sender, e);
 		}
 
 		// WM_SETREDRAW (muf) stops and restarts the drawing of a control while it is refilled.

@@ -10,7 +10,8 @@ namespace EvviZo
 		// DialogEkarteAccount_SelectSpec.cs:17,32 (may the karte billing add or edit a spec)
 		internal bool sub_check_active_chart_num_in_error_status()
 		{
-			throw new NotSupportedException("FormConsultHistory.sub_check_active_chart_num_in_error_status");
+			// The spec may be added or edited unless another PC holds it.
+			return LockCheckAnotherLock();
 		}
 
 		// .8.Designer.cs:660, .9.cs:254
@@ -1144,13 +1145,18 @@ namespace EvviZo
 		// .12.cs:467, .12.cs:488
 		private void wtf()
 		{
-			throw new NotSupportedException("FormConsultHistory.wtf");
+			// The attachment list starts again from no page.
+			ekarteImgDataPageCurLabel.Text = "";
+			ekarteImgDataPageCountLabel.Text = "";
+			imageDataPageCurLabel.Text = "";
+			imageDataPageCountLabel.Text = "";
 		}
 
 		// .12.cs:466, .12.cs:487
 		private void wtj()
 		{
-			throw new NotSupportedException("FormConsultHistory.wtj");
+			// A list still being read is stopped first.
+			StopLoadThread();
 		}
 
 		// .13.cs:117, .13.cs:147, .13.cs:154, .13.cs:162

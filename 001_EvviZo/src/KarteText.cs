@@ -1,48 +1,47 @@
-using System;
-
 namespace EvviZo
 {
 	/// <summary>
-	/// The readable SQL and text table of the karte's item list (UserCtrlEkarteItemList). The SQL keywords and separators the code names are written here (IN lists joined by
-	/// commas, Ctrl+Z for the undo keys); the pieces naming tables, columns, filters and messages are not in this
-	/// tree and refuse until written from their callers.
+	/// The readable SQL and text table of the karte's item list (UserCtrlEkarteItemList): the SQL pieces its
+	/// queries join (item master a joined to its special symbols b; the pet's info i joined to the pet p; the
+	/// karte's treatment k joined to its consult h), the columns its tables and grids are read by, its filters
+	/// and its message.
 	/// </summary>
 	internal static class KarteText
 	{
-		internal static string ColAmount { get { throw new NotSupportedException("KarteText.ColAmount"); } }
-		internal static string ColDefaultValue { get { throw new NotSupportedException("KarteText.ColDefaultValue"); } }
-		internal static string ColFloatKigo { get { throw new NotSupportedException("KarteText.ColFloatKigo"); } }
-		internal static string ColKigo { get { throw new NotSupportedException("KarteText.ColKigo"); } }
-		internal static string ColKigoNumber { get { throw new NotSupportedException("KarteText.ColKigoNumber"); } }
-		internal static string ColLastDoText { get { throw new NotSupportedException("KarteText.ColLastDoText"); } }
-		internal static string ColReserveNumber { get { throw new NotSupportedException("KarteText.ColReserveNumber"); } }
-		internal static string ColSpecialId { get { throw new NotSupportedException("KarteText.ColSpecialId"); } }
-		internal static string FilterAndSubCate { get { throw new NotSupportedException("KarteText.FilterAndSubCate"); } }
-		internal static string FilterSpecDefault { get { throw new NotSupportedException("KarteText.FilterSpecDefault"); } }
-		internal static string MsgPetDataError { get { throw new NotSupportedException("KarteText.MsgPetDataError"); } }
-		internal static string NumberMark { get { throw new NotSupportedException("KarteText.NumberMark"); } }
-		internal static string SqlAndConsultDate { get { throw new NotSupportedException("KarteText.SqlAndConsultDate"); } }
-		internal static string SqlAndPetId { get { throw new NotSupportedException("KarteText.SqlAndPetId"); } }
+		internal const string ColAmount = "default_value";
+		internal const string ColDefaultValue = "default_value";
+		internal const string ColFloatKigo = "float_kigo";
+		internal const string ColKigo = "kigo";
+		internal const string ColKigoNumber = "kigo_number";
+		internal const string ColLastDoText = "treat_text";
+		internal const string ColReserveNumber = "reserve_number";
+		internal const string ColSpecialId = "special_id";
+		internal const string FilterAndSubCate = " AND sub_cate = ";
+		internal const string FilterSpecDefault = " AND reserve_number > 0";
+		internal const string MsgPetDataError = "ペット情報を読み込めませんでした。";
+		internal const string NumberMark = "※";
+		internal const string SqlAndConsultDate = " AND h.consult_date < '";
+		internal const string SqlAndPetId = " AND h.pet_id = ";
 		internal const string SqlCloseParen = ")";
-		internal static string SqlConsultDateClose { get { throw new NotSupportedException("KarteText.SqlConsultDateClose"); } }
+		internal const string SqlConsultDateClose = "'";
 		internal const string SqlFrom = " FROM ";
-		internal static string SqlHistoryJoinOn { get { throw new NotSupportedException("KarteText.SqlHistoryJoinOn"); } }
+		internal const string SqlHistoryJoinOn = " AS h ON k.history_id = h.history_id";
 		internal const string SqlInnerJoin = " INNER JOIN ";
-		internal static string SqlJoin { get { throw new NotSupportedException("KarteText.SqlJoin"); } }
-		internal static string SqlJoinWhereMidCateIn { get { throw new NotSupportedException("KarteText.SqlJoinWhereMidCateIn"); } }
-		internal static string SqlKarteAlias { get { throw new NotSupportedException("KarteText.SqlKarteAlias"); } }
-		internal static string SqlLastDoCondition { get { throw new NotSupportedException("KarteText.SqlLastDoCondition"); } }
-		internal static string SqlLastDoOrderBy { get { throw new NotSupportedException("KarteText.SqlLastDoOrderBy"); } }
-		internal static string SqlLastDoSelect { get { throw new NotSupportedException("KarteText.SqlLastDoSelect"); } }
+		internal const string SqlJoin = " AS a INNER JOIN ";
+		internal const string SqlJoinWhereMidCateIn = " AS b ON a.item_id = b.sub_cate WHERE a.mid_cate IN (";
+		internal const string SqlKarteAlias = " AS k";
+		internal const string SqlLastDoCondition = " WHERE k.treat_text <> ''";
+		internal const string SqlLastDoOrderBy = " ORDER BY h.consult_date DESC";
+		internal const string SqlLastDoSelect = "SELECT TOP 1 k.treat_text";
 		internal const string SqlListSeparator = ",";
-		internal static string SqlPetCondition { get { throw new NotSupportedException("KarteText.SqlPetCondition"); } }
-		internal static string SqlPetInfoAlias { get { throw new NotSupportedException("KarteText.SqlPetInfoAlias"); } }
-		internal static string SqlPetJoinOn { get { throw new NotSupportedException("KarteText.SqlPetJoinOn"); } }
-		internal static string SqlPetOrderBy { get { throw new NotSupportedException("KarteText.SqlPetOrderBy"); } }
-		internal static string SqlRpreTail { get { throw new NotSupportedException("KarteText.SqlRpreTail"); } }
-		internal static string SqlSelectFrom { get { throw new NotSupportedException("KarteText.SqlSelectFrom"); } }
-		internal static string SqlWhereMidCateIn { get { throw new NotSupportedException("KarteText.SqlWhereMidCateIn"); } }
-		internal static string SqlWherePetId { get { throw new NotSupportedException("KarteText.SqlWherePetId"); } }
+		internal const string SqlPetCondition = " WHERE p.del_flg = 0";
+		internal const string SqlPetInfoAlias = " AS i";
+		internal const string SqlPetJoinOn = " AS p ON i.pet_id = p.pet_id";
+		internal const string SqlPetOrderBy = " ORDER BY i.pet_id";
+		internal const string SqlRpreTail = " ORDER BY disp_number";
+		internal const string SqlSelectFrom = "SELECT * FROM ";
+		internal const string SqlWhereMidCateIn = " WHERE mid_cate IN (";
+		internal const string SqlWherePetId = " AND p.pet_id = ";
 		internal const string UndoKeys = "^z";
 	}
 }

@@ -1,0 +1,223 @@
+using System;
+using System.Data;
+using System.Data.SqlClient;
+using System.IO;
+using System.Windows.Forms;
+using C1.Win.C1FlexGrid;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace EvviZo
+{
+	public partial class FormConsultHistory : Form
+	{
+		// The consult day the daily panel shows: the date of ekarteConsultDateLabel.
+		private string ConsultDay
+		{
+			get { return ekarteConsultDateLabel.Text; }
+		}
+
+		// The date of a row of the consult date list (its first column).
+		private string ConsultDateOfRow(int row)
+		{
+			return Conversions.ToString(ekarteConsultDateGrid[row, ekarteConsultDateGrid.Cols.Fixed]);
+		}
+
+		// Shows a consult day of the open karte in the daily panel and reads the karte of that day.
+		private void ShowConsultDay(string date)
+		{
+			ekarteConsultDateLabel.Text = date;
+			if (mta != null)
+			{
+				F(mta.w, date);
+			}
+		}
+
+		// Gives the pet a consult on the day (GetHistoryId makes it when the day has none) and shows it.
+		private void AddConsultDay(string date)
+		{
+			try
+			{
+				using (SqlConnection connection = OpenKarteConnection())
+				{
+					GetHistoryId(date, connection.CreateCommand());
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			ShowConsultDay(date);
+		}
+
+		// Adds images, PDFs or movies to the consult shown: each file is entered in the image table
+		// (nak) and copied into the karte's folder under the name it gets there.
+		private void AddAttachments(ConsultTypeEnum kind)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			using (OpenFileDialog dialog = new OpenFileDialog())
+			{
+				dialog.Multiselect = true;
+				if (kind == ConsultTypeEnum.Img)
+				{
+					dialog.Filter = "画像ファイル|*.jpg;*.jpeg;*.png;*.bmp;*.gif";
+				}
+				else if (kind == ConsultTypeEnum.Pdf)
+				{
+					dialog.Filter = "PDFファイル|*.pdf";
+				}
+				else
+				{
+					dialog.Filter = "動画ファイル|*.mp4;*.avi;*.mov;*.wmv;*.mpg";
+				}
+				if (dialog.ShowDialog(this) != DialogResult.OK)
+				{
+					return;
+				}
+				string date = ConsultDay;
+				try
+				{
+					foreach (string file in dialog.FileNames)
+					{
+						string name = nak(-1, date, Path.GetFileName(file));
+						File.Copy(file, Path.Combine(AttachmentFolder(kind), name));
+					}
+				}
+				catch (Exception ex)
+				{
+					MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				}
+				F(mta.w, date);
+			}
+		}
+
+		// The folder a karte's files of the kind are kept in: movies in the movie folder, the rest
+		// in the image folder.
+		private string AttachmentFolder(ConsultTypeEnum kind)
+		{
+			return kind == ConsultTypeEnum.Movie ? global::w.ag.GetMoviePath() : ImageFolder;
+		}
+
+		// An open connection to the karte's database.
+		private static SqlConnection OpenKarteConnection()
+		{
+			SqlConnection connection = new SqlConnection(global::w.ac.Q);
+			connection.Open();
+			return connection;
+		}
+
+		// Deletes the treatment and prescription rows of a consult.
+		private static void DeleteConsultTreatment(object historyId)
+		{
+			using (SqlConnection connection = OpenKarteConnection())
+			{
+				SqlCommand command = connection.CreateCommand();
+				command.CommandText = "DELETE FROM " + global::w.ac.TBL_TREAT + " WHERE " + (string)global::g.kk.ahax() + " = @history_id";
+				command.Parameters.AddWithValue("@history_id", historyId);
+				command.ExecuteNonQuery();
+			}
+		}
+
+		// Shows the pet's specs in the spec choice, which is open only for choosing one spec.
+		private void ShowSpecList()
+		{
+			ekarteSpecSelectComboBox.Enabled = ekarteSpecSelectDateRadio.Checked;
+			if (mta == null)
+			{
+				return;
+			}
+			LoadSpecData(mta.w);
+			ekarteSpecSelectComboBox.Items.Clear();
+			foreach (DataRow row in nab.Rows)
+			{
+				ekarteSpecSelectComboBox.Items.Add(Conversions.ToString(row[(string)global::g.kk.yhl()]));
+			}
+			if (ekarteSpecSelectComboBox.Items.Count > 0)
+			{
+				ekarteSpecSelectComboBox.SelectedIndex = 0;
+			}
+		}
+
+		// The spec chosen in the spec choice, -1 without one.
+		private int SelectedSpecId()
+		{
+			int specId;
+			return int.TryParse(Conversions.ToString(ekarteSpecSelectComboBox.SelectedItem), out specId) ? specId : -1;
+		}
+
+		// Fills one of the karte's list grids with the rows of a table; each grid row keeps its data row.
+		private static void FillListGrid(C1FlexGrid grid, DataTable table)
+		{
+			grid.Rows.Count = grid.Rows.Fixed;
+			if (table == null)
+			{
+				return;
+			}
+			grid.Cols.Count = grid.Cols.Fixed + table.Columns.Count;
+			for (int c = 0; c < table.Columns.Count; c++)
+			{
+				grid.Cols[grid.Cols.Fixed + c].Name = table.Columns[c].ColumnName;
+			}
+			foreach (DataRow row in table.Rows)
+			{
+				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed).UserData = row;
+			}
+		}
+
+		// The data row of the row chosen in a list grid, null without one.
+		private static DataRow SelectedListRow(C1FlexGrid grid)
+		{
+			return grid.Row >= grid.Rows.Fixed ? grid.Rows[grid.Row].UserData as DataRow : null;
+		}
+
+		// A list grid's yes/no cell is drawn as a check mark.
+		private void DrawListCell(C1FlexGrid grid, OwnerDrawCellEventArgs e)
+		{
+			if (e.Row < grid.Rows.Fixed || e.Col < grid.Cols.Fixed || !(grid[e.Row, e.Col] is bool))
+			{
+				return;
+			}
+			e.Text = "";
+			e.DrawCell();
+			if ((bool)grid[e.Row, e.Col])
+			{
+				DrawCheckMark(e);
+			}
+			e.Handled = true;
+		}
+
+		// Enter opens the chosen row of a list grid, Delete deletes it.
+		private static void ListGridKeyUp(KeyEventArgs e, EventHandler open, EventHandler delete)
+		{
+			if (e.KeyCode == Keys.Enter)
+			{
+				open(null, EventArgs.Empty);
+			}
+			else if (e.KeyCode == Keys.Delete)
+			{
+				delete(null, EventArgs.Empty);
+			}
+		}
+
+		// One tick of a held arrow: the daily karte moves a step; once the button is let go the
+		// timer ends (null).
+		private Timer ScrollDailyKarte(Timer timer, int step)
+		{
+			if (Control.MouseButtons == MouseButtons.None)
+			{
+				timer.Stop();
+				timer.Dispose();
+				return null;
+			}
+			HtmlDocument document = dailyWebBrowser.Document;
+			if (document != null && document.Body != null)
+			{
+				document.Body.ScrollTop += step;
+			}
+			return timer;
+		}
+	}
+}

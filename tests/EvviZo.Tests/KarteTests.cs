@@ -1,0 +1,155 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Reflection;
+using System.Threading;
+using System.Windows.Forms;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// The e-karte's own jobs: close, and the SOAP, treatment, schema and memo entries. Their buttons
+	// ask for the licence first, which the stand-in refuses; the entry tests start behind that check,
+	// with the dialog each button opens.
+	public class KarteTests
+	{
+		private static FormConsultHistory OpenKarte(out MDIParentStart main)
+		{
+			main = Reflect.ShowScreen(Reflect.Mode("MODE_CONSULTHISTORY"));
+			return main.childFormConsultHistory;
+		}
+
+		[Fact]
+		public void CloseGoesBackToTheCustomerScreen()
+		{
+			MDIParentStart main;
+			FormConsultHistory karte = OpenKarte(out main);
+			Exception stop = Record.Exception(() => Reflect.Click(karte, "BtnConsultHistoryClose_Click"));
+
+			Assert.Equal(MDIParentStart.MODE_CUSTINFO, main.mode);
+			// The customer screen reads the settings class (w.ac) as it is made, unless it is up.
+			Assert.True(stop == null ? main.mode_prev == MDIParentStart.MODE_CUSTINFO : stop.InnerException is TypeInitializationException);
+		}
+
+		[Theory]
+		[InlineData("ekarteSoapAddButton_Click")]
+		[InlineData("ekarteTreatAddButton_Click")]
+		[InlineData("ekarteSchemaAddButton_Click")]
+		[InlineData("ekarteMemoAddButton_Click")]
+		public void EntryButtonsAskForTheLicence(string handler)
+		{
+			MDIParentStart main;
+			FormConsultHistory karte = OpenKarte(out main);
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Reflect.Click(karte, handler);
+				Assert.Equal(new[] { "MessageBoxForm" }, closer.Seen.Select(f => f.GetType().Name));
+			}
+		}
+
+		[Fact]
+		public void SoapEntryTellsWhenItCannotBeSaved()
+		{
+			DialogEkarteSOAPAddEdit soap = new DialogEkarteSOAPAddEdit(3, 7);
+			List<Exception> stops = ShowDialogWorked(soap, () =>
+			{
+				((TextBox)Reflect.Get(soap, "tbx_subjective")).Text = "食欲がない";
+				((TextBox)Reflect.Get(soap, "tbx_bw")).Text = "4.2";
+				((Button)Reflect.Get(soap, "btn_add")).PerformClick();
+			}, out List<Form> seen);
+
+			// Its phrases and medicines are read from the settings class (w.ac) as it loads; the SOAP
+			// table and connection are there too: the entry says it could not save and is not saved.
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.Contains(seen, f => f.Text == "SOAP");
+			Assert.NotEqual(DialogResult.OK, soap.DialogResult);
+			Assert.False(soap.isEdited);
+		}
+
+		[Fact]
+		public void TreatmentEntryStopsAtTheSettings()
+		{
+			// The dialog takes its row colours from the settings class (w.ac) as it is made.
+			Type karteType = typeof(MDIParentStart).Assembly.GetType("w.x");
+			ConstructorInfo make = typeof(DialogEkarteTreatAndPs).GetConstructor(Reflect.Any, null, new[] { typeof(int), typeof(string), typeof(MDIParentStart).Assembly.GetType("w.a"), karteType, typeof(int) }, null);
+			Exception stop = Assert.ThrowsAny<Exception>(() => make.Invoke(new object[] { -1, "2026/08/01", null, Activator.CreateInstance(karteType, true), 0 }));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+
+		[Fact]
+		public void SchemaEntryAddsNothingWithoutItsSchemas()
+		{
+			MDIParentStart main;
+			FormConsultHistory karte = OpenKarte(out main);
+			MethodInfo open = typeof(FormConsultHistory).GetMethod("a", Reflect.Any, null, new[] { typeof(int), typeof(int), typeof(string) }, null);
+			bool added = true;
+			List<Exception> stops = Stops(() =>
+			{
+				using (ModalCloser closer = new ModalCloser())
+				{
+					added = (bool)open.Invoke(karte, new object[] { 7, 3, "2026/08/01" });
+					Assert.Contains(closer.Seen, f => f is DialogEkarteSchemaAddEdit);
+				}
+			});
+
+			// The pet's schemas are read from the settings class (w.ac) as the dialog loads.
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.False(added);
+		}
+
+		[Fact]
+		public void MemoEntryStopsAtTheSettingsWhenSaved()
+		{
+			DialogEkarteMedicalMemo memo = new DialogEkarteMedicalMemo(3, 7, "2026/08/01");
+			Exception saveStop = null;
+			List<Exception> loadStops = ShowDialogWorked(memo, () =>
+			{
+				((TextBox)Reflect.Get(memo, "tbx_memo")).Text = "経過観察";
+				saveStop = Record.Exception(() => ((Button)Reflect.Get(memo, "btn_ok")).PerformClick());
+			}, out _);
+
+			// The template is read from the settings class (w.ac) as it loads, and the confirmation's
+			// text on OK is there too.
+			Assert.IsType<TypeInitializationException>(Assert.Single(loadStops));
+			Assert.IsType<TypeInitializationException>(saveStop);
+			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
+		}
+
+		// What stops the screens' events while the action runs, as the program's unhandled
+		// exceptions would go.
+		private static List<Exception> Stops(Action action)
+		{
+			List<Exception> stops = new List<Exception>();
+			ThreadExceptionEventHandler record = (s, e) => stops.Add(e.Exception);
+			Application.ThreadException += record;
+			try
+			{
+				action();
+			}
+			finally
+			{
+				Application.ThreadException -= record;
+			}
+			return stops;
+		}
+
+		// Shows the dialog as its karte button does, works it once it is up, and closes it.
+		private static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen)
+		{
+			List<Form> forms = null;
+			dialog.Shown += (s, e) => work();
+			List<Exception> stops = Stops(() =>
+			{
+				using (ModalCloser closer = new ModalCloser())
+				{
+					dialog.ShowDialog();
+					forms = closer.Seen;
+				}
+			});
+			seen = forms;
+			dialog.Dispose();
+			return stops;
+		}
+	}
+}
