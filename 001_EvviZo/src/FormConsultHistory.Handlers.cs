@@ -735,6 +735,7 @@ namespace EvviZo
 
 		private void ekarteViewerButton_Click(object sender, EventArgs e)
 		{
+			nbt(sender, e);
 		}
 
 		private void ekarteYobouAddDropDownButton_Click(object sender, EventArgs e)
@@ -992,6 +993,26 @@ namespace EvviZo
 
 		private void y5(object sender, EventArgs e)
 		{
+			// The kinds of entry the karte shows are chosen below the filter button; the karte of the
+			// day is shown again with them.
+			if (mzp == null)
+			{
+				mzp = new bool[] { true, true, true, true, true, true, true };
+			}
+			Control button = (Control)sender;
+			DialogEkarteHistoryFilter filter = new DialogEkarteHistoryFilter(button.PointToScreen(new System.Drawing.Point(0, button.Height)), Array.TrueForAll(mzp, shown => shown), mzp);
+			if (filter.ShowDialog(this) != DialogResult.OK)
+			{
+				return;
+			}
+			if (filter.is_disp_all)
+			{
+				for (int i = 0; i < mzp.Length; i++)
+				{
+					mzp[i] = true;
+				}
+			}
+			ShowConsultDay(ConsultDay);
 		}
 
 		private void y7(object sender, EventArgs e)
