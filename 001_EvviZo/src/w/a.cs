@@ -1,7 +1,7 @@
 namespace w
 {
     // The customer record the main window keeps for the customer it has open (MDIParentStart.rjk), filled
-    // from the customer table by MDIParentStart.wa.
+    // from the customer table by MDIParentStart.wa; the customer screen copies it (mw).
     internal partial class a
     {
         internal int me;
@@ -56,5 +56,15 @@ namespace w
         internal string x = "";
         internal string y = "";
         internal string z = "";
+
+        internal string A = "";
+
+        /// <summary>
+        /// Copy of this customer.
+        /// </summary>
+        internal a mw()
+        {
+            return (a)MemberwiseClone();
+        }
     }
 }

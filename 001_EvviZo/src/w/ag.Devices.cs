@@ -5,8 +5,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    // Settings the customer screen and the card dialogs read: the rewritable-card (ABS1231)
-    // settings and the option switches, in the shape of their siblings in ag.5.cs.
+    // Device settings: the rewritable-card unit (ABS1231) of the customer screen and the card dialogs, and the
+    // caller-ID devices the main window's serial handlers read.
     internal static partial class ag
     {
         // The rewritable-card settings the master program keeps (its card settings screen): the
@@ -49,12 +49,6 @@ namespace w
             return Conversions.ToInteger(RewriteCornerValue(ac.COL_RW_CARD_KIND, "0"));
         }
 
-        // Print the chip number's second part after the first.
-        internal static bool xjt()
-        {
-            return OptionOn((string)global::g.kk.gtam());
-        }
-
         // Character replacements for the chip number ("ab,cd": a becomes b, c becomes d).
         internal static string xjd()
         {
@@ -83,111 +77,26 @@ namespace w
             v.ComParaRW.ComRetry = 3;
         }
 
-        // F4 starts the card-reader input tool on the customer screen.
-        internal static bool xjs()
+        // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.
+        internal static int DeviceMode()
         {
-            return OptionOn((string)global::g.kk.gtaf());
+            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
         }
 
-        // Export folder of the customer CSV (リージアス).
-        internal static string xjj()
+        internal static int PrimaryDeviceMode()
         {
-            return t((string)global::g.kk.gtag());
+            return DeviceMode();
         }
 
-        // VitaCR link: on when an output is set; 1 sends on a customer change.
-        internal static bool IsUseVitaCR()
+        internal static int SecondaryDeviceMode()
         {
-            return GetVitaCROutput() > 0;
+            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
         }
 
-        internal static bool IsOutputVitaCR_ByCustChange()
+        // Days of calling history the main window lists.
+        internal static int HistoryDays()
         {
-            return GetVitaCROutput() == 1;
-        }
-
-        internal static bool IsUseVitaCR_VFile()
-        {
-            return OptionOn((string)global::g.kk.gtah());
-        }
-
-        internal static bool IsUseCustFaceFile()
-        {
-            return OptionOn((string)global::g.kk.gtai());
-        }
-
-        internal static bool IsUseCloudflare()
-        {
-            return OptionOn((string)global::g.kk.gtaj());
-        }
-
-        // Up/Down in the pet list scrolls without reloading the pet at each step.
-        internal static bool xku()
-        {
-            return OptionOn((string)global::g.kk.gtak());
-        }
-
-        // Customer numbers are numbered (their number of digits is limited).
-        internal static bool z()
-        {
-            return OptionOn((string)global::g.kk.gtal());
-        }
-
-        // Insurer (y) and plan (rsy) names of an insurance plan code.
-        internal static string y(string plan_code)
-        {
-            if (string.IsNullOrEmpty(plan_code))
-            {
-                return "";
-            }
-            return GetInsInfoFromPlanCode(plan_code);
-        }
-
-        internal static string rsy(string plan_code)
-        {
-            if (string.IsNullOrEmpty(plan_code))
-            {
-                return "";
-            }
-            if (rrv == null)
-            {
-                LoadInsPlan();
-            }
-            DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
-            if (rows.Length == 0 || Information.IsDBNull(rows[0][ac.COL_PLAN_NAME]))
-            {
-                return "";
-            }
-            return Conversions.ToString(rows[0][ac.COL_PLAN_NAME]);
-        }
-
-        // The start checks of the customer screen: the database answers, a query runs, a customer row reads.
-        internal static void ConnectTest()
-        {
-            using (SqlConnection connection = new SqlConnection(ac.Q))
-            {
-                connection.Open();
-            }
-        }
-
-        internal static void QueryTest()
-        {
-            using (SqlConnection connection = new SqlConnection(ac.Q))
-            {
-                SqlCommand command = new SqlCommand("SELECT 1", connection);
-                connection.Open();
-                command.ExecuteScalar();
-            }
-        }
-
-        internal static DataSet GetDataSetFromHD_TopOne()
-        {
-            DataSet dataSet = new DataSet();
-            using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 1 * FROM " + ac.TBL_CUSTDATA, ac.Q))
-            {
-                adapter.Fill(dataSet);
-            }
-            return dataSet;
+            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
         }
     }
 }

@@ -1,10 +1,13 @@
 using System.Data;
+using System.Data.SqlClient;
+using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    // The main window's names for ag's loaders (MDIParentStart.LoadMasterData), the caller-ID device
-    // settings its serial handlers read, and the F12 option.
+    // The masters under the names the screens call them by: the main window's loaders (MDIParentStart.LoadMasterData),
+    // the staff list of the e-karte's print dialogs, the insurer and plan names of a plan code, and the customer
+    // screen's start checks of the database.
     internal static partial class ag
     {
         internal static void LoadReserveOptionFromDB()
@@ -17,54 +20,77 @@ namespace w
             ag.ё.LoadDeadLost();
         }
 
-        // The clinic option row enables the F12 function; without the column it stays off.
-        internal static bool IsF12FunctionEnabled()
+        // The name the e-karte's print dialogs (FormPrintSettingCertificate, DialogPrintSettingBloodCerti) use for the
+        // whole staff list.
+        internal static string[] w()
         {
-            LoadClinicOptionFromDB();
-            DataTable table = ag.ё.GetOptionTable();
-            string column = Conversions.ToString(global::g.kk.gocd());
-            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
+            return GetStaffs();
+        }
+
+        // The name FormPrintSettingKensaGraph uses for the list its approver combo offers besides the director and the veterinarians: the whole staff.
+        internal static string[] getEmbryos()
+        {
+            return GetStaffs();
+        }
+
+        // Insurer (y) and plan (rsy) names of an insurance plan code.
+        internal static string y(string plan_code)
+        {
+            if (string.IsNullOrEmpty(plan_code))
             {
-                return false;
+                return "";
             }
-            return Conversions.ToBoolean(table.Rows[0][column]);
+            return GetInsInfoFromPlanCode(plan_code);
         }
 
-        // The clinic option row says whether the Petcone (Aqua receipt) link is used; without the column it is not.
-        internal static bool IsUsePetcone()
+        internal static string rsy(string plan_code)
         {
-            LoadClinicOptionFromDB();
-            DataTable table = ag.ё.GetOptionTable();
-            string column = Conversions.ToString(global::g.kk.gocf());
-            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
+            if (string.IsNullOrEmpty(plan_code))
             {
-                return false;
+                return "";
             }
-            return Conversions.ToBoolean(table.Rows[0][column]);
+            if (rrv == null)
+            {
+                LoadInsPlan();
+            }
+            DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
+            if (rows.Length == 0 || Information.IsDBNull(rows[0][ac.COL_PLAN_NAME]))
+            {
+                return "";
+            }
+            return Conversions.ToString(rows[0][ac.COL_PLAN_NAME]);
         }
 
-        // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.
-        internal static int DeviceMode()
+        // The start checks of the customer screen: the database answers, a query runs, a customer row reads.
+        internal static void ConnectTest()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
+            using (SqlConnection connection = new SqlConnection(ac.Q))
+            {
+                connection.Open();
+            }
         }
 
-        internal static int PrimaryDeviceMode()
+        internal static void QueryTest()
         {
-            return DeviceMode();
+            using (SqlConnection connection = new SqlConnection(ac.Q))
+            {
+                SqlCommand command = new SqlCommand("SELECT 1", connection);
+                connection.Open();
+                command.ExecuteScalar();
+            }
         }
 
-        internal static int SecondaryDeviceMode()
+        internal static DataSet GetDataSetFromHD_TopOne()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
+            DataSet dataSet = new DataSet();
+            using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 1 * FROM " + ac.TBL_CUSTDATA, ac.Q))
+            {
+                adapter.Fill(dataSet);
+            }
+            return dataSet;
         }
 
-        // Days of calling history the main window lists.
-        internal static int HistoryDays()
-        {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
-        }
-
+        // The clinic option row the option getters read.
         internal partial class ё
         {
             internal static DataTable GetOptionTable()

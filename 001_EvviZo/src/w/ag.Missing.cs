@@ -1,10 +1,24 @@
 namespace w
 {
-	// Members of w.ag used by the accounting screen (FormAccount) and the sales entry (w.ae).
+	// Members the screens call whose work no piece of w.ag holds: each throws NotSupportedException with its name.
+	// The comments name the callers.
 	internal static partial class ag
 	{
-		// Master loads of FormAccount.LoadMasterData (FormAccount.4.cs:1171-1192) and w.ae.xU (w/ae.cs:677-686);
-		// they have no body in this tree yet and refuse until written from their callers.
+		// The e-karte screen (FormConsultHistory): rsw is set when the masters changed since the karte last read them
+		// (xkw checks; the karte clears it after reloading).
+		internal static bool rsw;
+
+		internal static void xkw()
+		{
+			throw new System.NotSupportedException("w.ag.xkw");
+		}
+
+		internal static int[] a(string key)
+		{
+			throw new System.NotSupportedException("w.ag.a(string)");
+		}
+
+		// Master loads of FormAccount.LoadMasterData (FormAccount.4.cs:1171-1192) and w.ae.xU (w/ae.cs:677-686).
 		internal static void rsz()
 		{
 			throw new System.NotSupportedException("w.ag.rsz");
@@ -41,9 +55,8 @@ namespace w
 			throw new System.NotSupportedException("w.ag.xka");
 		}
 
-		// The texts of the accounting print and the journal tool launch (FormAccount.8.cs,
-		// which names w.ag cls_Glb). Those of the insurance calculation's message are written; the rest refuse until
-		// written from their callers.
+		// The texts of the accounting print and the journal tool launch (FormAccount.8.cs, which names w.ag
+		// cls_Glb); those of the insurance calculation's message are written.
 		internal static string const_Landscape { get { throw new System.NotSupportedException("w.ag.const_Landscape"); } }
 		internal static string const_Color { get { throw new System.NotSupportedException("w.ag.const_Color"); } }
 		internal static string const_vbInformation { get { return "情報"; } }
@@ -67,6 +80,31 @@ namespace w
 		internal static bool q()
 		{
 			throw new System.NotSupportedException("w.ag.q");
+		}
+
+		// The DM screen (FormDM).
+		// FormDM.7.Designer.cs:109 (bp, after J)
+		internal static void D()
+		{
+			throw new System.NotSupportedException("w.ag.D");
+		}
+
+		// FormDM.8.Designer.cs:174 (a page header field shown or not)
+		internal static bool K()
+		{
+			throw new System.NotSupportedException("w.ag.K");
+		}
+
+		// FormDM.8.Designer.cs:386-633 (two kind names for the print headings)
+		internal static string[] c()
+		{
+			throw new System.NotSupportedException("w.ag.c");
+		}
+
+		// FormDM.8.Designer.cs:506 (kind names for the print headings)
+		internal static string[] x()
+		{
+			throw new System.NotSupportedException("w.ag.x");
 		}
 	}
 }

@@ -1,10 +1,11 @@
+using System.Data;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    // Option switches read by the reception screen (and the customer screen), in the shape of
-    // their siblings in ag.5.cs.
+    // The option switches and settings the screens read, in the shape of their siblings in ag.5.cs: those of the
+    // settings text (OptionOn, t) and the flag columns of the clinic option row.
     internal static partial class ag
     {
         // EPARK reception list instead of the plain visitor list.
@@ -41,6 +42,131 @@ namespace w
                 enabled = Operators.CompareString(text, (string)global::g.kk.aabi(), false) == 0;
             }
             return enabled;
+        }
+
+        // Print the chip number's second part after the first.
+        internal static bool xjt()
+        {
+            return OptionOn((string)global::g.kk.gtam());
+        }
+
+        // F4 starts the card-reader input tool on the customer screen.
+        internal static bool xjs()
+        {
+            return OptionOn((string)global::g.kk.gtaf());
+        }
+
+        // Export folder of the customer CSV (リージアス).
+        internal static string xjj()
+        {
+            return t((string)global::g.kk.gtag());
+        }
+
+        // VitaCR link: on when an output is set; 1 sends on a customer change.
+        internal static bool IsUseVitaCR()
+        {
+            return GetVitaCROutput() > 0;
+        }
+
+        internal static bool IsOutputVitaCR_ByCustChange()
+        {
+            return GetVitaCROutput() == 1;
+        }
+
+        internal static bool IsUseVitaCR_VFile()
+        {
+            return OptionOn((string)global::g.kk.gtah());
+        }
+
+        internal static bool IsUseCustFaceFile()
+        {
+            return OptionOn((string)global::g.kk.gtai());
+        }
+
+        internal static bool IsUseCloudflare()
+        {
+            return OptionOn((string)global::g.kk.gtaj());
+        }
+
+        // Up/Down in the pet list scrolls without reloading the pet at each step.
+        internal static bool xku()
+        {
+            return OptionOn((string)global::g.kk.gtak());
+        }
+
+        // Customer numbers are numbered (their number of digits is limited).
+        internal static bool z()
+        {
+            return OptionOn((string)global::g.kk.gtal());
+        }
+
+        // Time limit handed to the web connector of the online insurance requests.
+        internal static int xjl()
+        {
+            int number = 0;
+            string text = t((string)global::g.kk.g7ad()).Trim();
+            if (Versioned.IsNumeric(text))
+            {
+                number = Conversions.ToInteger(text);
+            }
+            return number;
+        }
+
+        // The clinic option row enables the F12 function; without the column it stays off.
+        internal static bool IsF12FunctionEnabled()
+        {
+            LoadClinicOptionFromDB();
+            DataTable table = ag.ё.GetOptionTable();
+            string column = Conversions.ToString(global::g.kk.gocd());
+            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
+            {
+                return false;
+            }
+            return Conversions.ToBoolean(table.Rows[0][column]);
+        }
+
+        // The clinic option row says whether the Petcone (Aqua receipt) link is used; without the column it is not.
+        internal static bool IsUsePetcone()
+        {
+            LoadClinicOptionFromDB();
+            DataTable table = ag.ё.GetOptionTable();
+            string column = Conversions.ToString(global::g.kk.gocf());
+            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
+            {
+                return false;
+            }
+            return Conversions.ToBoolean(table.Rows[0][column]);
+        }
+
+        // The accounting screens' names for clinic options (DialogAccountCertificate reads them as SystemSetting):
+        // each is a flag column of the clinic option row; without the column it is off.
+        // ポイントを使う
+        internal static bool IsPointEnabled()
+        {
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.g5pa()));
+        }
+
+        // カード払いの見出しを「電子マネー」にする
+        internal static bool IsCardCaptionAlt()
+        {
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.g5pb()));
+        }
+
+        // 預り金の入力欄へ自動でフォーカスする
+        internal static bool IsAutoFocusCalc()
+        {
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.g5pc()));
+        }
+
+        private static bool ClinicOptionFlag(string column)
+        {
+            LoadClinicOptionFromDB();
+            DataTable table = ag.ё.GetOptionTable();
+            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
+            {
+                return false;
+            }
+            return Conversions.ToBoolean(table.Rows[0][column]);
         }
     }
 }

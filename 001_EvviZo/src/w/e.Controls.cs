@@ -3,8 +3,10 @@ using System.Windows.Forms;
 
 namespace w
 {
-	// Input-field helpers the e-karte's dialogs (DialogKensaAddEdit) wire through w.e: the same as EvviZo.FunctionLibrary.
-	internal partial class e
+	// Helpers of input fields and other controls: the handlers the e-karte's dialogs (DialogKensaAddEdit) wire
+	// through w.e (the same as EvviZo.FunctionLibrary), the caret and the mouse pointer, and a text measured on a
+	// control.
+	static partial class e
 	{
 		internal static void ChangeControlBackColor_Enter(object sender, EventArgs e)
 		{
@@ -25,12 +27,6 @@ namespace w
 		internal static void a(object sender, EventArgs e)
 		{
 			EvviZo.FunctionLibrary.SelectText(sender, e);
-		}
-
-		// The name the urine/stool certificate dialog uses for storing a print setting under its key.
-		internal static void SetRegistry(string key, string name, string value)
-		{
-			SetRegValue(key, name, value);
 		}
 
 		// Puts the caret of the text box back at the given character index.
@@ -60,6 +56,24 @@ namespace w
 		{
 			box.SelectionStart = box.GetCharIndexFromPosition(caret);
 			box.SelectionLength = 0;
+		}
+
+		// The label-width shortening of ә.υ under its readable name.
+		internal static string GetAjustLengthString(string text, System.Windows.Forms.Label label)
+		{
+			return ә.υ(text, label);
+		}
+
+		// One 100 ms step of Sleep: the window handles its messages meanwhile.
+		internal static void Sleep()
+		{
+			Sleep(100L);
+		}
+
+		// Width of a text in pixels when drawn with the font.
+		internal static double GetTextPixel(string text, System.Drawing.Font font)
+		{
+			return System.Windows.Forms.TextRenderer.MeasureText(text ?? "", font).Width;
 		}
 	}
 }

@@ -1,32 +1,36 @@
 using System;
+using System.Collections.Generic;
 using System.Data;
 using System.IO;
 using System.Text;
 using System.Windows.Forms;
-using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-	// Members of w.e used by the sales spreadsheet and analysis screens.
+	// Files and other programs: the files that hand a customer and pet to the FCR, Regius and CR links, tables saved
+	// as CSV or workbook, the print trace, and other programs started.
 	static partial class e
 	{
-		// A typed date is accepted when it reads as a date; else err says why.
-		internal static bool a(string date_text, ref string err)
+		// FCR and Regius links: the customer and pet go out in the files ә.WriteFcrFile and
+		// ә.WriteRegiusFile write (patient = karte no, family name = owner, first name = pet).
+		internal static bool OutputFcr(string karte_no, string cust_name, string cust_name_ruby, string pet_name, string pet_name_ruby, string birthday, string sex)
 		{
-			if (Information.IsDate(date_text))
-			{
-				err = "";
-				return true;
-			}
-			err = "日付が正しくありません。";
-			return false;
+			return ә.WriteFcrFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
-		// A typed month (year and month) is accepted when it reads as a date; else err says why.
-		internal static bool w(string month_text, ref string err)
+		internal static bool OutputRegius(string karte_no, string cust_name, string cust_name_ruby, string pet_name, string pet_name_ruby, string birthday, string sex)
 		{
-			return a(month_text, ref err);
+			return ә.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
+		}
+
+		// The CR link (ag.xis) for every karte added at once, as FormCustInfo sends one (xfb).
+		internal static void a(List<string> karte_nos)
+		{
+			foreach (string karte_no in karte_nos)
+			{
+				xfb(karte_no);
+			}
 		}
 
 		// Asks where to save, with the given default name and filter; "" when cancelled.
@@ -86,6 +90,45 @@ namespace w
 				}
 			}
 			book.Save(path);
+		}
+
+		/// <summary>
+		/// 印刷の途中経過を記録する (トレースに時刻付きで書く)
+		/// </summary>
+		internal static void xif(object message)
+		{
+			System.Diagnostics.Trace.WriteLine(System.DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss.fff ") + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(message));
+		}
+
+		// Before another program runs from the utilities: pending window messages are handled first.
+		internal static void PrepareExternalRun()
+		{
+			Application.DoEvents();
+		}
+
+		// Starts another program; false when it is missing or does not start.
+		internal static bool RunExternal(string path)
+		{
+			try
+			{
+				string fullPath = System.IO.Path.GetFullPath(path);
+				if (!System.IO.File.Exists(fullPath))
+				{
+					return false;
+				}
+				System.Diagnostics.Process.Start(fullPath);
+				return true;
+			}
+			catch (Exception)
+			{
+				return false;
+			}
+		}
+
+		// Starts the reminder tool (its path is rqi).
+		internal static void rqx()
+		{
+			System.Diagnostics.Process.Start(rqi);
 		}
 	}
 }

@@ -1,42 +1,153 @@
 using System;
+using System.Collections.Generic;
 
 namespace w
 {
-	// Members of w.e used by the accounting screen (FormAccount) and the karte billing (DialogEkarteAccont).
-	// They have no body in this tree yet; they refuse until written from their callers.
+	// Members the screens and the other pieces call whose work no piece of w.e holds: each throws
+	// NotSupportedException with its name. The comments name the callers.
 	static partial class e
 	{
+		// The customer and card screens: delete/move records of monitored pets; nothing to write when no pet is
+		// monitored.
+		internal static string MakeSql_WarningCustRec_Insert(List<int> pet_ids)
+		{
+			if (pet_ids == null || pet_ids.Count == 0)
+			{
+				return "";
+			}
+			throw new NotSupportedException("MakeSql_WarningCustRec_Insert");
+		}
+
+		// Links that hand a customer or pet to an outside program (cloud sync, CR and V-file links, spec history).
+		internal static void SyncOneCustomer(string karte_no)
+		{
+			throw new NotSupportedException("SyncOneCustomer");
+		}
+
+		internal static void xfb(string karte_no)
+		{
+			throw new NotSupportedException("xfb");
+		}
+
+		internal static string calcAge(int spec_id)
+		{
+			throw new NotSupportedException("calcAge");
+		}
+
+		internal static string MakeCmdSpecInsert(int customer_id, int pet_id, string karte_no)
+		{
+			throw new NotSupportedException("MakeCmdSpecInsert");
+		}
+
+		internal static void UpdateVitaCR_VFile_PetInf(int id, string name, int key, string kind, string item, string mode, string text, string note, decimal amount)
+		{
+			throw new NotSupportedException("UpdateVitaCR_VFile_PetInf");
+		}
+
+		// Next date of a preventive treatment of the pet for the card (vaccine, filaria ...).
+		internal static string a(int pet_index, string karte_no, bool with_date)
+		{
+			throw new NotSupportedException("a(int, string, bool)");
+		}
+
+		// Whether a pet can be added for the customer, and which notice tells why not.
+		internal static bool g(int customer_id)
+		{
+			throw new NotSupportedException("g(int)");
+		}
+
+		internal static bool xim(int kind)
+		{
+			throw new NotSupportedException("xim");
+		}
+
+		internal static string xid(int spec_id)
+		{
+			throw new NotSupportedException("xid");
+		}
+
+		internal static bool OutputVitaCR(string karte_no, string cust_name, string pet_name, int sex, string birthday, string tel, string code, string state)
+		{
+			throw new NotSupportedException("OutputVitaCR");
+		}
+
+		// The search, reception and reservation screens: links to outside programs (CR / lab / shop links).
+		internal static void xfr(string cust_no)
+		{
+			throw new NotSupportedException("xfr");
+		}
+
+		internal static void xgb(int customer_id)
+		{
+			throw new NotSupportedException("xgb");
+		}
+
+		internal static void rqu(int pet_id)
+		{
+			throw new NotSupportedException("rqu");
+		}
+
+		// The e-karte screen (FormConsultHistory; see FormConsultHistory.Missing.cs).
+		internal static void M()
+		{
+			throw new System.NotSupportedException("w.e.M");
+		}
+
+		internal static void x()
+		{
+			throw new System.NotSupportedException("w.e.x()");
+		}
+
+		internal static bool a(int ident, string pet_id, string org_cid)
+		{
+			throw new System.NotSupportedException("w.e.a(int, string, string)");
+		}
+
+		internal static bool a(int ident, string pet_id, string org_cid, ref string facility)
+		{
+			throw new System.NotSupportedException("w.e.a(int, string, string, ref string)");
+		}
+
+		internal static bool a(string address, int consult_id)
+		{
+			throw new System.NotSupportedException("w.e.a(string, int)");
+		}
+
+		internal static void a(int record_id, string record_key, int spec_id, string kind, string item, string action, string before_text, string after_text, decimal amount)
+		{
+			throw new System.NotSupportedException("w.e.a(int, string, int, ...)");
+		}
+
+		internal static bool w(int ident, string pet_id, string org_cid)
+		{
+			throw new System.NotSupportedException("w.e.w(int, string, string)");
+		}
+
+		internal static void w(System.Windows.Forms.Control control)
+		{
+			throw new System.NotSupportedException("w.e.w(Control)");
+		}
+
+		internal static void xgd(int ident, string pet_id, string org_cid)
+		{
+			throw new System.NotSupportedException("w.e.xgd");
+		}
+
+		internal static void xig(int pet_id)
+		{
+			throw new System.NotSupportedException("w.e.xig");
+		}
+
+		internal static void xih(string text)
+		{
+			throw new System.NotSupportedException("w.e.xih");
+		}
+
+		// The accounting screen (FormAccount), the karte billing (DialogEkarteAccont) and the sales entry (w.ae).
 		// FormAccount.4.cs:1185 (LoadMasterData)
 		internal static void c()
 		{
 			throw new NotSupportedException("w.e.c");
-		}
-
-		// FormAccount.4.cs:1216 (ReturnToHome): a notice shown for the screen being left goes away with it, as on the
-		// other screens' way back (h).
-		internal static void b()
-		{
-			BeforeModeChange();
-		}
-
-		// FormAccount.4.cs:1217 (ReturnToHome), FormAccount.7.Designer.cs:333 (the sub display's colours): a second
-		// screen, the customer's, is connected.
-		internal static bool xhn()
-		{
-			return System.Windows.Forms.Screen.AllScreens.Length > 1;
-		}
-
-		// FormAccount.4.cs:1219 (ReturnToHome): the sub displays the accounting showed close.
-		internal static void d()
-		{
-			System.Windows.Forms.FormCollection forms = System.Windows.Forms.Application.OpenForms;
-			for (int i = forms.Count - 1; i >= 0; i--)
-			{
-				if (forms[i] is EvviZo.DialogSubDispMini)
-				{
-					forms[i].Close();
-				}
-			}
 		}
 
 		// FormAccount.7.Designer.cs:315 (a value sent on)
@@ -69,12 +180,6 @@ namespace w
 			throw new NotSupportedException("w.e.GetStrPosFromByteAry");
 		}
 
-		// DialogEstimate.cs:2966 (which names w.e CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
-		internal static decimal fnk_hasu_edit(decimal tax)
-		{
-			return EvviZo.FormAccount.woo(tax);
-		}
-
 		// w/ae.3.cs:486-487 (the key of a record written by the command)
 		internal static string a(System.Data.SqlClient.SqlCommand command, int id)
 		{
@@ -85,6 +190,37 @@ namespace w
 		internal static bool rqu(System.Collections.Generic.List<string> keys)
 		{
 			throw new NotSupportedException("w.e.rqu(List<string>)");
+		}
+
+		// FormSpreadsheet.3.cs:40 (which names w.e GradButton): the gradient buttons back to their normal colours.
+		internal static void btnResetColor()
+		{
+			throw new NotSupportedException("w.e.btnResetColor");
+		}
+
+		// The insurance record export (E.4.cs).
+		// E.4.cs:310 ... (the separator written before every field but the first)
+		private static string rpm
+		{
+			get { throw new NotSupportedException("w.e.rpm"); }
+		}
+
+		// E.4.cs:306 ... (the text of one field as written to the record)
+		private static string z(string value)
+		{
+			throw new NotSupportedException("w.e.z(string)");
+		}
+
+		// E.4.cs:554 (the weight as written when rpz is on)
+		private static string r(string weight)
+		{
+			throw new NotSupportedException("w.e.r(string)");
+		}
+
+		// E.4.cs:550 (the text of the sex code)
+		private static string xgc(int sex)
+		{
+			throw new NotSupportedException("w.e.xgc");
 		}
 	}
 }

@@ -1,93 +1,23 @@
-using System;
-using System.Collections.Generic;
+using System.Data.SqlClient;
+using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-	// Members of w.e used by the search, reception and reservation screens.
+	// Records of the clinic database: whether a customer number is taken, the INSERTs of a new customer and pet, and
+	// the locks of the specs.
 	static partial class e
 	{
-		// Called before a screen sets a new mode and hides itself.
-		internal static void h()
+		// Whether a customer with this customer number is in the customer table.
+		internal static bool ExistsCustNo(string cust_no)
 		{
-			BeforeModeChange();
-		}
-
-		// A notice shown for the screen being left goes away with it.
-		internal static void BeforeModeChange()
-		{
-			EraseNotice();
-		}
-
-		// A karte number: digits, with the hyphen between customer and pet number.
-		internal static bool IsValidKarteNo(string karte_no)
-		{
-			if (string.IsNullOrEmpty(karte_no))
+			using (SqlConnection connection = new SqlConnection(ac.Q))
 			{
-				return false;
+				SqlCommand command = connection.CreateCommand();
+				command.CommandText = "SELECT COUNT(*) FROM " + ac.TBL_CUSTDATA + " WHERE " + global::g.kk.aauf() + " = @no";
+				command.Parameters.AddWithValue("@no", cust_no ?? "");
+				connection.Open();
+				return Conversions.ToInteger(command.ExecuteScalar()) > 0;
 			}
-			bool digit = false;
-			foreach (char c in karte_no)
-			{
-				if (char.IsDigit(c))
-				{
-					digit = true;
-				}
-				else if (c != '-')
-				{
-					return false;
-				}
-			}
-			return digit;
-		}
-
-		// The e-karte is a registered-only function.
-		internal static bool xhk()
-		{
-			return CheckLicense(true);
-		}
-
-		// The karte the consult history screen opens next.
-		internal static void xht(string karte_no)
-		{
-			global::a.ab.Forms.MDIParentStart.m_karte_no = karte_no;
-		}
-
-		// The links below hand a customer or pet to an outside program (CR / lab / shop links);
-		// their file layouts are not in this tree.
-		internal static void xfr(string cust_no)
-		{
-			throw new NotSupportedException("xfr");
-		}
-
-		internal static void xgb(int customer_id)
-		{
-			throw new NotSupportedException("xgb");
-		}
-
-		internal static void rqu(int pet_id)
-		{
-			throw new NotSupportedException("rqu");
-		}
-
-		// The CR link (ag.xis) for every karte added at once, as FormCustInfo sends one (xfb).
-		internal static void a(List<string> karte_nos)
-		{
-			foreach (string karte_no in karte_nos)
-			{
-				xfb(karte_no);
-			}
-		}
-
-		// The reception's names for HasVisitMemo and ShowVisitMemoList: a customer with visit
-		// memos gets the memo list when a visit is added.
-		internal static bool F(int customer_id)
-		{
-			return HasVisitMemo(customer_id);
-		}
-
-		internal static void xin(int customer_id)
-		{
-			ShowVisitMemoList(customer_id);
 		}
 
 		// INSERT of a new customer / pet (the caller appends the id query); the same statements
@@ -146,10 +76,28 @@ namespace w
 			return SQL;
 		}
 
-		// Starts the reminder tool (its path is rqi).
-		internal static void rqx()
+		// A spec can be edited here when no other PC holds its lock.
+		internal static bool LockSpec(int spec_id)
 		{
-			System.Diagnostics.Process.Start(rqi);
+			return !ә.IsSpecLockedByOthers(spec_id, global::a.ab.Forms.MDIParentStart.m_pc_nickname);
+		}
+
+		// Tells who holds the lock of the spec (and lets it be released).
+		internal static void ShowLockingMsg(int spec_id)
+		{
+			ә.CheckSpecLock(spec_id);
+		}
+
+		// Another PC holds the lock of the spec.
+		internal static bool IsLocking_AnotherUser(int spec_id, string address)
+		{
+			return ә.IsSpecLockedByOthers(spec_id, address);
+		}
+
+		// Releases this PC's lock of the spec.
+		internal static void UnLockSpec(int spec_id)
+		{
+			ә.DeleteOwnSpecLock(spec_id);
 		}
 	}
 }

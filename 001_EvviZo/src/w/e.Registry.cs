@@ -1,23 +1,26 @@
-using Microsoft.VisualBasic;
 using Microsoft.Win32;
 
 namespace w
 {
-	// The helpers of w/_.cs (file associations and the FCR/Regius name texts) that it calls and
-	// does not hold.
+	// The registry: a print setting stored under its key, and the file associations of HKEY_CLASSES_ROOT (a PDF
+	// program, keys, ProgIDs and shell commands).
 	static partial class e
 	{
-		// Half-width katakana for the export files: the long vowel mark and spaces in their
-		// half-width forms.
-		internal static string q(string text)
+		// The name the urine/stool certificate dialog uses for storing a print setting under its key.
+		internal static void SetRegistry(string key, string name, string value)
 		{
-			return (text ?? "").Replace('ー', 'ｰ').Replace('－', '-').Replace('　', ' ');
+			SetRegValue(key, name, value);
 		}
 
-		// A person's name as the export files write it: family and first name with the separator.
-		internal static string x(string last_name, string first_name)
+		/// <summary>
+		/// PDF を開くソフトが登録されているか (拡張子 .pdf の関連付け)
+		/// </summary>
+		internal static bool IsExistPdf()
 		{
-			return last_name + (string)global::g.kk.xtr() + first_name;
+			using (Microsoft.Win32.RegistryKey key = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".pdf"))
+			{
+				return key != null && !string.IsNullOrEmpty(key.GetValue("") as string);
+			}
 		}
 
 		// Whether HKEY_CLASSES_ROOT has the key.

@@ -5,25 +5,10 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-	// The main window's and Home's names on e (FormHome calls e as PublicFunction).
+	// What the screens do through w.e as they open, change mode and close: notices, the selected customer and
+	// karte, the sub displays, and Home's PC information and debug input (FormHome calls e as PublicFunction).
 	static partial class e
 	{
-		// The measurement-log import and the test log of e.7.cs: fields per imported row, the last
-		// worker and model written, the warning file (without ".txt") and the error log.
-		private static int rqj = 25;
-
-		internal static string rqk = "";
-
-		internal static string rql = "";
-
-		private static string rqm = Conversions.ToString(global::g.kk.gocg());
-
-		private static string rqn = Conversions.ToString(global::g.kk.goch());
-
-		// The stored credentials (EnumServices).
-		[System.Runtime.InteropServices.DllImport("advapi32.dll", EntryPoint = "CredEnumerateW", CharSet = System.Runtime.InteropServices.CharSet.Unicode, SetLastError = true)]
-		private static extern bool a(string filter, int flag, ref int count, ref IntPtr credentials);
-
 		// F10 on Home: this PC's name and addresses and the program version.
 		internal static void ShowPCInfo()
 		{
@@ -57,32 +42,7 @@ namespace w
 		{
 		}
 
-		// Before another program runs from the utilities: pending window messages are handled first.
-		internal static void PrepareExternalRun()
-		{
-			Application.DoEvents();
-		}
-
-		// Starts another program; false when it is missing or does not start.
-		internal static bool RunExternal(string path)
-		{
-			try
-			{
-				string fullPath = System.IO.Path.GetFullPath(path);
-				if (!System.IO.File.Exists(fullPath))
-				{
-					return false;
-				}
-				System.Diagnostics.Process.Start(fullPath);
-				return true;
-			}
-			catch (Exception)
-			{
-				return false;
-			}
-		}
-
-		// Steps whose work is not in this tree: they change nothing.
+		// Home's steps that change nothing.
 		internal static void sendAquaReceiptConfigration()
 		{
 		}
@@ -102,6 +62,98 @@ namespace w
 		internal static bool xhh()
 		{
 			return false;
+		}
+
+		// Called before a screen sets a new mode and hides itself.
+		internal static void h()
+		{
+			BeforeModeChange();
+		}
+
+		// A notice shown for the screen being left goes away with it.
+		internal static void BeforeModeChange()
+		{
+			EraseNotice();
+		}
+
+		// The e-karte is a registered-only function.
+		internal static bool xhk()
+		{
+			return CheckLicense(true);
+		}
+
+		// The karte the consult history screen opens next.
+		internal static void xht(string karte_no)
+		{
+			global::a.ab.Forms.MDIParentStart.m_karte_no = karte_no;
+		}
+
+		// The customer whose pets are being read becomes the main window's selected customer.
+		internal static void xgr(string cust_no)
+		{
+			global::a.ab.Forms.MDIParentStart.m_cust_no_selected = cust_no;
+		}
+
+		// The reception's names for HasVisitMemo and ShowVisitMemoList: a customer with visit
+		// memos gets the memo list when a visit is added.
+		internal static bool F(int customer_id)
+		{
+			return HasVisitMemo(customer_id);
+		}
+
+		internal static void xin(int customer_id)
+		{
+			ShowVisitMemoList(customer_id);
+		}
+
+		// Releases a pop-up or dialog whose result the karte has read (as DropDownFilaria_FormClosed does with Dispose).
+		internal static void x(System.Windows.Forms.Form form)
+		{
+			form.Dispose();
+		}
+
+		/// <summary>
+		/// お知らせを、いま前面にある画面の中央に出す
+		/// </summary>
+		internal static void ShowNotice(object message)
+		{
+			Form owner = Form.ActiveForm;
+			if (owner == null && Application.OpenForms.Count > 0)
+			{
+				owner = Application.OpenForms[0];
+			}
+			if (owner == null)
+			{
+				return;
+			}
+			ShowNotice(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(message), owner);
+		}
+
+		// FormAccount.4.cs:1216 (ReturnToHome): a notice shown for the screen being left goes away with it, as on the
+		// other screens' way back (h).
+		internal static void b()
+		{
+			BeforeModeChange();
+		}
+
+		// FormAccount.4.cs:1217 (ReturnToHome), FormAccount.7.Designer.cs:333 (the sub display's colours): a second
+		// screen, the customer's, is connected.
+		internal static bool xhn()
+		{
+			return System.Windows.Forms.Screen.AllScreens.Length > 1;
+		}
+
+		// FormAccount.4.cs:1219 (ReturnToHome): the sub displays the accounting showed close.
+		internal static void d()
+		{
+			System.Windows.Forms.FormCollection forms = System.Windows.Forms.Application.OpenForms;
+			for (int i = forms.Count - 1; i >= 0; i--)
+			{
+				if (forms[i] is EvviZo.DialogSubDispMini)
+				{
+					forms[i].Close();
+				}
+			}
 		}
 	}
 }

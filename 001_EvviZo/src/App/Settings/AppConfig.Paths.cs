@@ -2,16 +2,25 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace App.Settings
 {
-    // Names the insurance-claim dialogs read that AppConfig does not hold.
+    // Files, programs and pages the screens open or read.
     internal partial class AppConfig
     {
+        // The portable installer DialogUpdateFileInfo opens.
+        internal static readonly string PERTABLE_INSTALLER_RDS_PATH = Conversions.ToString(ResourceStrings.goao());
+
+        // The B6 form order page DialogB6Order opens.
+        internal static readonly string URI_B6_ORDER = Conversions.ToString(ResourceStrings.goap());
+
+        // The list of utilities DialogUtilitySelect offers (CSV).
+        internal static readonly string UtilityListPath = Conversions.ToString(ResourceStrings.goaq());
+
+        // Programs are started by name plus this extension.
+        internal const string ExeExtension = ".exe";
+
         // Result file the web connector writes for the Anicom approval request (DialogInsAnicom).
         internal static readonly string G = Conversions.ToString(ResourceStrings.g7aa());
 
         // Result file the web connector writes for the iPet approval request (DialogInsIPet).
         internal static readonly string H = Conversions.ToString(ResourceStrings.g7ab());
-
-        // Service code sent in the iPet online request.
-        internal static readonly string ua = Conversions.ToString(ResourceStrings.g7ac());
     }
 }

@@ -2,55 +2,11 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace App.Settings
 {
-    // Names the search, reception and reservation screens read that AppConfig does not hold.
+    // Registry keys and value names the screens keep their settings under.
     internal partial class AppConfig
     {
-        // The search screen's connection: the clinic database.
-        internal static string sqlConnection
-        {
-            get
-            {
-                return Q;
-            }
-        }
-
-        // The connection as DialogVisitorAdd names it.
-        internal static string ConnString
-        {
-            get
-            {
-                return Q;
-            }
-        }
-
-        // The connection as DialogEparkPetAdd names it.
-        internal static string conn_string
-        {
-            get
-            {
-                return Q;
-            }
-        }
-
-        // Saved search conditions.
-        internal static readonly string TBL_CONDITION = Conversions.ToString(ResourceStrings.gzqa());
-
-        // The reservation list's query parts and the columns/styles its grid draws by.
-        internal const string szCommon4SQLAdapter_s = "SELECT * FROM ";
-
-        internal const string szOrder4SQLAdapter_ID = " ORDER BY RESERVE_ID";
-
-        internal const string TBL_RESERVE_RESERVEMODE = "RESERVEMODE";
-
-        internal const string TBL_PETDATA_PET_TREATMENTTYPE = "PET_TREATMENTTYPE";
-
-        internal const string SCP_COLUMN_NAME_110_ROW_101_01 = "RESERVE_ID";
-
-        internal const string SCP_COLUMN_NAME_110_ROW_101_03 = "ROW_EVEN";
-
-        internal const string SCP_COLUMN_NAME_110_ROW_101_04 = "ROW_ODD";
-
-        internal const string SCP_COLUMN_NAME_110_ROW_101_05 = "ROW_SELECTED";
+        // Registry value (under the program's key) of the screen scale DialogAppSize sets.
+        internal static readonly string REG_NAME_APPSIZE = Conversions.ToString(ResourceStrings.goan());
 
         // Registry names of the reservation print settings and their defaults.
         internal static readonly string ox = Conversions.ToString(ResourceStrings.gzqf());
@@ -63,7 +19,15 @@ namespace App.Settings
 
         internal static readonly string strPrtColor = Conversions.ToString(ResourceStrings.gzqj());
 
-        // Programs are started by name plus this extension.
-        internal const string ExeExtension = ".exe";
+        // A value under the program's key that the e-karte screen reads (FormConsultHistory).
+        internal static readonly string od = Conversions.ToString(ResourceStrings.gyaak());
+
+        // The value names of a print setting's position or size (wO), of the treatment dialog's setting (pa) and of
+        // the paper size.
+        internal static readonly string wO = Conversions.ToString(ResourceStrings.gxbbf());
+
+        internal static readonly string pa = Conversions.ToString(ResourceStrings.gxbbg());
+
+        internal static readonly string REG_NAME_PAPERSIZE = Conversions.ToString(ResourceStrings.gxbbh());
     }
 }

@@ -2,9 +2,95 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace App.Settings
 {
-    // Names the e-karte's dialogs (group G4b: vaccine/exam/SOAP/schema/memo/print dialogs) read that AppConfig does not hold.
+    // Table and column names, and the pieces and formats of the SQL the screens build.
     internal partial class AppConfig
     {
+        // Tables of the main window's database upgrade steps (ModUtility) and of its Home dialogs.
+        internal static readonly string AR_SHZEI = Conversions.ToString(ResourceStrings.goaa());
+
+        internal static readonly string TBL_DISPCTL = Conversions.ToString(ResourceStrings.goab());
+
+        internal static readonly string TBL_DOCMEMO = Conversions.ToString(ResourceStrings.goac());
+
+        internal static readonly string TBL_DOCRECEE = Conversions.ToString(ResourceStrings.goad());
+
+        internal static readonly string TBL_DOCSCHEDULE = Conversions.ToString(ResourceStrings.goae());
+
+        internal static readonly string TBL_DOCTOR = Conversions.ToString(ResourceStrings.goaf());
+
+        internal static readonly string TBL_SYSDT = Conversions.ToString(ResourceStrings.goag());
+
+        internal static readonly string TBL_SYSTEM = Conversions.ToString(ResourceStrings.goah());
+
+        internal static readonly string TBL_TENCOM = Conversions.ToString(ResourceStrings.goai());
+
+        internal static readonly string TBL_TODOKEI = Conversions.ToString(ResourceStrings.goaj());
+
+        internal static readonly string TBL_UKEMAIN = Conversions.ToString(ResourceStrings.goak());
+
+        internal static readonly string TBL_VERSION = Conversions.ToString(ResourceStrings.goal());
+
+        internal static readonly string TBL_WORK = Conversions.ToString(ResourceStrings.goam());
+
+        // Table of the hospital card print settings.
+        internal static readonly string wW = Conversions.ToString(ResourceStrings.gtac());
+
+        // Plan name column of the insurance plan table.
+        internal static readonly string COL_PLAN_NAME = Conversions.ToString(ResourceStrings.gtae());
+
+        // The card corner table (rewritable-card settings of the master program) and its columns:
+        // printer type, print layout, label kind, white card kind, chip number replacements.
+        internal static readonly string TBL_RW_CORNER = Conversions.ToString(ResourceStrings.gtan());
+
+        internal static readonly string COL_RW_PRT_TYPE = Conversions.ToString(ResourceStrings.gtao());
+
+        internal static readonly string COL_RW_PRINT_INFO = Conversions.ToString(ResourceStrings.gtap());
+
+        internal static readonly string COL_RW_LABEL_KIND = Conversions.ToString(ResourceStrings.gtaq());
+
+        internal static readonly string COL_RW_CARD_KIND = Conversions.ToString(ResourceStrings.gtar());
+
+        internal static readonly string COL_RW_NAME_EX = Conversions.ToString(ResourceStrings.gtas());
+
+        // Saved search conditions.
+        internal static readonly string TBL_CONDITION = Conversions.ToString(ResourceStrings.gzqa());
+
+        // The reservation list's query parts and the columns/styles its grid draws by.
+        internal const string szCommon4SQLAdapter_s = "SELECT * FROM ";
+
+        internal const string szOrder4SQLAdapter_ID = " ORDER BY RESERVE_ID";
+
+        internal const string TBL_RESERVE_RESERVEMODE = "RESERVEMODE";
+
+        internal const string TBL_PETDATA_PET_TREATMENTTYPE = "PET_TREATMENTTYPE";
+
+        internal const string SCP_COLUMN_NAME_110_ROW_101_01 = "RESERVE_ID";
+
+        internal const string SCP_COLUMN_NAME_110_ROW_101_03 = "ROW_EVEN";
+
+        internal const string SCP_COLUMN_NAME_110_ROW_101_04 = "ROW_ODD";
+
+        internal const string SCP_COLUMN_NAME_110_ROW_101_05 = "ROW_SELECTED";
+
+        // Tables of the e-karte screen (FormConsultHistory).
+        internal static readonly string TBL_ETC_EXAM = Conversions.ToString(ResourceStrings.gyaaa());
+
+        internal static readonly string TBL_HTML_SETTING = Conversions.ToString(ResourceStrings.gyaab());
+
+        internal static readonly string TBL_SCHEMA = Conversions.ToString(ResourceStrings.gyaac());
+
+        internal static readonly string TBL_SOAP = Conversions.ToString(ResourceStrings.gyaad());
+
+        internal static readonly string TBL_SUB_A = Conversions.ToString(ResourceStrings.gyaae());
+
+        internal static readonly string TBL_SUB_B = Conversions.ToString(ResourceStrings.gyaaf());
+
+        internal static readonly string TBL_SUB_C = Conversions.ToString(ResourceStrings.gyaag());
+
+        internal static readonly string TBL_TREAT = Conversions.ToString(ResourceStrings.gyaah());
+
+        // Tables of the e-karte's dialogs (vaccine, exam, SOAP, schema, memo and print dialogs), and the columns
+        // of the memo and medicine tables.
         internal static readonly string TBL_MEDICAL_TERM = Conversions.ToString(ResourceStrings.gxbaa());
 
         internal static readonly string TBL_MEMO_CATEGORY = Conversions.ToString(ResourceStrings.gxbab());
@@ -67,88 +153,12 @@ namespace App.Settings
 
         internal static readonly string CONSULT_MEDICINE_CODE = Conversions.ToString(ResourceStrings.gxbbe());
 
-        internal static readonly string wO = Conversions.ToString(ResourceStrings.gxbbf());
-
-        internal static readonly string pa = Conversions.ToString(ResourceStrings.gxbbg());
-
-        internal static readonly string REG_NAME_PAPERSIZE = Conversions.ToString(ResourceStrings.gxbbh());
-
-        internal static readonly string MESSAGE_CAPTION_1 = Conversions.ToString(ResourceStrings.gxbbi());
-
-        internal static readonly string MESSAGE_CAPTION_3 = Conversions.ToString(ResourceStrings.gxbbj());
-
-        internal static readonly string MESSAGE_CAPTION_4 = Conversions.ToString(ResourceStrings.gxbbk());
-
-        internal static readonly string MESSAGE_EKARTE_18 = Conversions.ToString(ResourceStrings.gxbbl());
-
-        internal static readonly string MESSAGE_EKARTE_19 = Conversions.ToString(ResourceStrings.gxbbm());
-
-        internal static readonly string MESSAGE_EKARTE_20 = Conversions.ToString(ResourceStrings.gxbbn());
-
-        internal static readonly string MESSAGE_EKARTE_24 = Conversions.ToString(ResourceStrings.gxbbo());
-
-        internal static readonly string MESSAGE_CONSULT_USER_MODIFIED_1 = Conversions.ToString(ResourceStrings.gxbbp());
-
-        internal static readonly string CBBX_ITEM_ALL = Conversions.ToString(ResourceStrings.gxbbq());
-
         internal static readonly string TBL_IMAGE_FILES = Conversions.ToString(ResourceStrings.gxbzz());
-
-        internal static string CONNECTION_STRING
-        {
-            get
-            {
-                return ConnectionString;
-            }
-        }
-
-        // The word category of the inquiry templates in the custom dictionary.
-        internal static readonly string EformTemplateWordCat = Conversions.ToString(ResourceStrings.gxbzy());
-
-        internal static string SqlConn
-        {
-            get
-            {
-                return ConnectionString;
-            }
-        }
 
         internal const string SQL_DB_DATETIMEFORMAT = "yyyy/MM/dd HH:mm:ss";
 
         // Appended to "select " after an INSERT on the same command: the id of the new row.
         internal const string DB_IDENTITY = "@@IDENTITY";
-
-        internal static string DBConnectionStr
-        {
-            get
-            {
-                return ConnectionString;
-            }
-        }
-
-        internal static string MasterDBConnectionStr
-        {
-            get
-            {
-                return MasterConnectionString;
-            }
-        }
-
-        internal static string gCON_DB_MAIN
-        {
-            get
-            {
-                return ConnectionString;
-            }
-        }
-
-        // The medicine/treatment masters (TBL_RPRE ...) of the item list.
-        internal static string gCON_DB_KCROUNDED
-        {
-            get
-            {
-                return MasterConnectionString;
-            }
-        }
 
         // The diagnosis list's query pieces: head ahead of the table name, tails after it.
         internal static object getClient()
@@ -165,5 +175,12 @@ namespace App.Settings
         {
             return ResourceStrings.gxbbt();
         }
+
+        // The schema and tables of the estimates (DialogEstimate).
+        internal static readonly string DbSchema = Conversions.ToString(ResourceStrings.g11aa());
+
+        internal static readonly string EstimateTable = Conversions.ToString(ResourceStrings.g11ab());
+
+        internal static readonly string SettingTable = Conversions.ToString(ResourceStrings.g11ac());
     }
 }

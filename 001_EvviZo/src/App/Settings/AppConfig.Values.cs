@@ -2,38 +2,34 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace App.Settings
 {
-    // Names the spec detail paste dialog and the estimate screen read that AppConfig does not hold.
+    // Values the screens compare with, write or send (codes and widths), and the customer and user of the spec
+    // detail paste.
     internal partial class AppConfig
     {
+        // The card printer type (ag.xiw) that means the ABS1231 reader/printer (ABS-V31).
+        internal static readonly string py = Conversions.ToString(ResourceStrings.gtaa());
+
+        // Two-letter code of the sales-detail rows the customer screen writes (first and second letter).
+        internal static readonly string pi = Conversions.ToString(ResourceStrings.gtab());
+
+        // The e-karte screen: the width of the checkup result page at normal size and at 125 %, and the value a
+        // vaccine row's kind column is compared with to choose how the vaccine dialog opens (pf).
+        internal static readonly string HtmlWidthNormal = Conversions.ToString(ResourceStrings.gyaai());
+
+        internal static readonly string HtmlWidthZoom125 = Conversions.ToString(ResourceStrings.gyaaj());
+
+        internal static readonly string pf = Conversions.ToString(ResourceStrings.gyaal());
+
+        // The word category of the inquiry templates in the custom dictionary.
+        internal static readonly string EformTemplateWordCat = Conversions.ToString(ResourceStrings.gxbzy());
+
+        // Service code sent in the iPet online request.
+        internal static readonly string ua = Conversions.ToString(ResourceStrings.g7ac());
+
         // The customer and user whose spec details DialogSpecDetailPaste reads (get_detail_data,
         // get_est_detail_data); null until set, which the queries send as an empty string.
         internal static string CustomerId;
         internal static string UserId;
-
-        // DialogEstimate (which names AppConfig AppSettingInfo): the fee masters are read on the master
-        // connection, the estimates and their settings on the main connection under their hidden schema
-        // and table names.
-        internal static string MstSQLConnector
-        {
-            get
-            {
-                return MasterConnectionString;
-            }
-        }
-
-        internal static string HnkSQLConnector
-        {
-            get
-            {
-                return Q;
-            }
-        }
-
-        internal static readonly string DbSchema = Conversions.ToString(ResourceStrings.g11aa());
-
-        internal static readonly string EstimateTable = Conversions.ToString(ResourceStrings.g11ab());
-
-        internal static readonly string SettingTable = Conversions.ToString(ResourceStrings.g11ac());
 
         // w/ae.3.cs:473 (a hidden part of the sales entry's record key)
         internal static readonly string ub = Conversions.ToString(ResourceStrings.g11ad());
