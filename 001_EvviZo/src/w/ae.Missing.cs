@@ -2,8 +2,8 @@ namespace w
 {
 	internal partial class ae
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
-		// written from the callers they refuse, as EvviZo's FormConsultHistory.Missing.cs does.
+		// Members the pieces call that no piece of the class holds; each names its callers and throws
+		// NotSupportedException with its name, as EvviZo's FormConsultHistory.Missing.cs does.
 
 		// ae.cs:471 (Shown)
 		private void vV(object sender, System.EventArgs e)

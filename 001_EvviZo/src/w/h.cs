@@ -2,7 +2,7 @@ namespace w
 {
     /// <summary>
     /// An overlay item of the karte screen (FormConsultHistory's muh and the mww list): wv draws it
-    /// again, bH releases it. No code creates one yet.
+    /// again, bH releases it. No code creates one.
     /// </summary>
     internal class h
     {
