@@ -117,5 +117,12 @@ namespace EvviZo
 		private void DialogEkarteLastDo_Load(object sender, EventArgs e)
 		{
 		}
+
+		// The item list asks after OK whether the last treatment replaces the entered one (UserCtrlEkarteItemList.cs:1288):
+		// it does unless the dialog was left in insert mode.
+		internal bool IsOverwrite
+		{
+			get { return !InsertMode; }
+		}
 	}
 }

@@ -239,5 +239,11 @@ namespace EvviZo
 		private void DialogEkarteTreatAndPs_AddSpec_Shown(object sender, EventArgs e)
 		{
 		}
+
+		// The count the treatment entry reads back (DialogEkarteTreatAndPs.cs:974) under its short name.
+		internal int cxh
+		{
+			get { return spec_count; }
+		}
 	}
 }

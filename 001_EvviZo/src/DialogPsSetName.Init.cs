@@ -102,5 +102,11 @@ namespace EvviZo
 		private void DialogPsSetName_Load(object sender, EventArgs e)
 		{
 		}
+
+		// The set name the treatment entry reads back after OK (DialogEkarteTreatAndPs.cs:540) under its short name.
+		internal string gxf
+		{
+			get { return tbx_ps_set_name.Text; }
+		}
 	}
 }
