@@ -9,8 +9,8 @@ namespace EvviZo
 {
 	public partial class DialogEkarteTreatAndPs
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
-		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+		// Members the other pieces of the class call; each names its callers. Those that throw
+		// NotSupportedException refuse the call.
 
 		// .cs:263
 		private void SaveTreatData(SqlCommand sql_cmd, int consult_id, string now_str)

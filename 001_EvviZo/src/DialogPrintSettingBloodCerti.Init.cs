@@ -400,8 +400,8 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// The dialog's strings, read by number from the hidden-string table. Like g.kk, the text is
-		/// not in the repository: every entry is an empty string.
+		/// The dialog's strings, read by number from the hidden-string table; as in g.kk, every entry
+		/// is an empty string.
 		/// </summary>
 		private static string getstring(int id)
 		{

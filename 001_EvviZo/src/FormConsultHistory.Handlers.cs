@@ -126,7 +126,7 @@ namespace EvviZo
 			VitalEdit_Click(sender, e);
 		}
 
-		// Handlers the wrappers and InitializeComponent wire whose bodies no piece holds yet.
+		// Handlers the wrappers and InitializeComponent wire.
 
 		private void BtnConsultHistoryCancel_Click(object sender, EventArgs e)
 		{

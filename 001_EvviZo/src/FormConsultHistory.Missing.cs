@@ -7,8 +7,8 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until
-		// their bodies are written from the callers they refuse, as the support layer does (w/e.G2.cs).
+		// Members the other pieces of the class call; each names its callers. Those that throw
+		// NotSupportedException refuse the call.
 
 		// DialogEkarteAccount_SelectSpec.cs:17,32 (may the karte billing add or edit a spec)
 		internal bool sub_check_active_chart_num_in_error_status()
@@ -1361,6 +1361,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.x");
 		}
 
+		// .7.cs:327, .7.cs:629, .7.cs:636, .7.cs:641
 		/// <summary>
 		/// Draws a grid cell as a push button carrying the cell's text (the edit/exam columns of the
 		/// kyoken and exam grids).
