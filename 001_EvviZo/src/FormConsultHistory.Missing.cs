@@ -1,11 +1,14 @@
 using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Win.C1FlexGrid;
 
 namespace EvviZo
 {
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until
-		// their bodies are written from the callers they refuse, as the support layer does (w/e.G2.cs).
+		// Members the other pieces of the class call; each names its callers. Those that throw
+		// NotSupportedException refuse the call.
 
 		// DialogEkarteAccount_SelectSpec.cs:17,32 (may the karte billing add or edit a spec)
 		internal bool sub_check_active_chart_num_in_error_status()
@@ -1356,6 +1359,19 @@ namespace EvviZo
 		private string x(int p0, bool p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.x");
+		}
+
+		// .7.cs:327, .7.cs:629, .7.cs:636, .7.cs:641
+		/// <summary>
+		/// Draws a grid cell as a push button carrying the cell's text (the edit/exam columns of the
+		/// kyoken and exam grids).
+		/// </summary>
+		private void DrawButtonCell(OwnerDrawCellEventArgs e)
+		{
+			ControlPaint.DrawButton(e.Graphics, e.Bounds, ButtonState.Normal);
+			Font font = (e.Style != null && e.Style.Font != null) ? e.Style.Font : Control.DefaultFont;
+			TextRenderer.DrawText(e.Graphics, e.Text ?? "", font, e.Bounds, SystemColors.ControlText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+			e.Handled = true;
 		}
 	}
 }
