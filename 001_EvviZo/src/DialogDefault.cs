@@ -1,6 +1,7 @@
 using System;
 using System.Drawing;
 using System.Windows.Forms;
+using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
@@ -20,6 +21,12 @@ namespace EvviZo
 			m_buttons = buttons;
 			m_icon = icon;
 			Load += DialogDefault_Load;
+		}
+
+		// FormDM.4.cs passes hidden texts (g.kk accessors, typed object) as message and title.
+		public DialogDefault(object msg, object title, MessageBoxButtons buttons, Icon icon)
+			: this(Conversions.ToString(msg), Conversions.ToString(title), buttons, icon)
+		{
 		}
 
 		private void DialogDefault_Load(object sender, EventArgs e)

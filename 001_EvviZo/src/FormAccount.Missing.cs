@@ -823,5 +823,29 @@ namespace EvviZo
 				form.PrintAccountReceipt(dlg);
 			}
 		}
+
+		// Reached from outside the screen: the spec list marks a changed selection (FormSpecList.cs), and the fee
+		// code rounds the outside tax (FormConsultHistory.11.cs, .6.designer.cs).
+		internal bool Change_On_SelectChanged;
+
+		/// <summary>
+		/// 外税額の端数処理 (医院の設定「外税額計算の端数処理方法」に従う)
+		/// </summary>
+		internal static decimal woo(decimal tax)
+		{
+			switch (global::w.ag.GetRoundTypeByOutTax())
+			{
+				case global::w.ag.RoundTypeByOutTax.Round_Ten:
+					return Math.Round(tax / 10m, MidpointRounding.AwayFromZero) * 10m;
+				case global::w.ag.RoundTypeByOutTax.RoundDown_Ten:
+					return Math.Floor(tax / 10m) * 10m;
+				case global::w.ag.RoundTypeByOutTax.RoundDown_One:
+					return Math.Floor(tax);
+				case global::w.ag.RoundTypeByOutTax.FiveRound:
+					return Math.Ceiling(tax - 0.5m);
+				default:
+					return Math.Round(tax, MidpointRounding.AwayFromZero);
+			}
+		}
 	}
 }

@@ -7,18 +7,10 @@ using C1.Win.C1Sizer;
 
 namespace EvviZo
 {
-	// The parts of FormDM that no piece holds: the print setting dialog's call back and the
-	// controls of FormDM.Designer.cs (InitializeComponent).
+	// The controls of FormDM.Designer.cs made and laid out (InitializeComponent); FormDM.Handlers.cs joins them to
+	// their handlers.
 	public partial class FormDM
 	{
-		// 印刷設定ダイアログの「印刷」から呼ばれる。PrintReport (FormDM.8.Designer.cs) は組まれた帳票を印刷する
-		// だけで、DM の帳票を組んでそれを呼ぶ処理はこのツリーにないため、書かれるまでは拒否する。
-		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
-		{
-			throw new NotSupportedException("FormDM.DialogPrintSettingDm_End");
-		}
-
-
 		private void InitializeComponent()
 		{
 			this.components = new System.ComponentModel.Container();

@@ -293,5 +293,12 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormDM.d");
 		}
+
+		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): PrintReport (.8.Designer.cs) prints a report already
+		// built, and no piece builds the DM report and hands it on, so this throws NotSupportedException.
+		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
+		{
+			throw new NotSupportedException("FormDM.DialogPrintSettingDm_End");
+		}
 	}
 }

@@ -1,10 +1,13 @@
+using System;
+
 namespace EvviZo
 {
-	// What the unsettled-spec list hands to the main window before it opens the account screen.
+	// What the main window holds for the account screen it opens: the unsettled-spec list's choices, and the pet,
+	// visitor and spec of the account.
 	public partial class MDIParentStart
 	{
 		// A fee-version choice that the next account must take: its name stands in for a spec key the list could not find.
-		// Nothing in the tree sets one yet, so the list uses its own key.
+		// Nothing sets one, so the list uses its own key.
 		internal class VersionChoice
 		{
 			internal string VersionName;
@@ -18,6 +21,17 @@ namespace EvviZo
 		internal void SetVisitDays(string kind)
 		{
 			visit_days_kind = kind;
+		}
+
+		// The pet, visitor and spec the account screen opens (FormAccount.9.cs: Accessors.SetPetId copies them after
+		// SetAbPetId). The lookup of a karte number has no statement in the code: it throws NotSupportedException.
+		internal static int ab_pet_id;
+		internal static int ab_visitor_id;
+		internal static int ab_spec_id;
+
+		internal static void SetAbPetId(string karte_no)
+		{
+			throw new NotSupportedException("MDIParentStart.SetAbPetId");
 		}
 	}
 }
