@@ -2,6 +2,7 @@ using System;
 
 namespace EvviZo
 {
+    // The dialog's Load, and the statements and parameters that register the friend from the call history.
     public partial class DialogAddFriend
     {
         /// <summary>

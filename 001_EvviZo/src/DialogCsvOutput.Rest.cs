@@ -6,6 +6,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    // The CSV output dialog's handlers (the mode's options, the date range) and its controls (InitializeComponent).
     public partial class DialogCsvOutput
     {
         // The options of the chosen mode are shown: display date and range, by subcategory, or by category.

@@ -5,6 +5,7 @@ using C1.Win.C1FlexGrid;
 
 namespace EvviZo
 {
+	// The medicine list's controls (InitializeComponent) and the handlers of its check list.
 	public partial class DialogDmMedicList
 	{
 		private void InitializeComponent()

@@ -5,6 +5,7 @@ using C1.Win.C1FlexGrid;
 
 namespace EvviZo
 {
+	// The vaccine list's controls (vzo, its InitializeComponent) and the handlers of its check list.
 	public partial class DialogDmVacMedicList
 	{
 		private void vzo()

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+    // The sales exclusion dialog's Load and Shown, and its controls (wdu, its InitializeComponent).
     public partial class DialogExecludeSales
     {
         // The sale to be excluded is shown: karte number, customer, total.

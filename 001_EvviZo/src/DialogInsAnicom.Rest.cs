@@ -10,6 +10,8 @@ using g;
 
 namespace EvviZo
 {
+	// The Anicom insurance dialog's controls (wee, its InitializeComponent), its handlers and the approval number
+	// inquiry.
 	public partial class DialogInsAnicom
 	{
 		private void wee()

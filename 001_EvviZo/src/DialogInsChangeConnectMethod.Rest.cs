@@ -4,6 +4,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+	// The dialog's controls (InitializeComponent) and its handlers.
 	public partial class DialogInsChangeConnectMethod
 	{
 		private void InitializeComponent()

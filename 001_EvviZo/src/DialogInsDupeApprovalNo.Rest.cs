@@ -4,6 +4,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+	// The dialog's controls (InitializeComponent) and its Load and Shown.
 	public partial class DialogInsDupeApprovalNo
 	{
 		private void InitializeComponent()

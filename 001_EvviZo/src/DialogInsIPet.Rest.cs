@@ -8,6 +8,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+	// The iPet insurance dialog's controls (InitializeComponent), its handlers and the approval number inquiry.
 	public partial class DialogInsIPet
 	{
 		private void InitializeComponent()

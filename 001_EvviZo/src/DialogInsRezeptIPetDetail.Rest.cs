@@ -4,6 +4,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+	// The dialog's controls (InitializeComponent) and its Load.
 	public partial class DialogInsRezeptIPetDetail
 	{
 		private void InitializeComponent()

@@ -8,6 +8,8 @@ using global::w;
 
 namespace EvviZo
 {
+	// The DM print setting dialog's controls (InitializeComponent), the saved print setting read and shown, the printer
+	// choice and the preview.
 	public partial class DialogPrintSettingDm
 	{
 		private void InitializeComponent()

@@ -7,7 +7,7 @@ namespace EvviZo
 	public partial class DialogPrintSettingEstimate
 	{
 		// The designer part (the constructor calls it whv): the controls of DialogPrintSettingEstimate.Designer.cs, laid out
-		// as the print setting of the DM screen lays out the same controls (DialogPrintSettingDm.G7.cs), with the copy
+		// as the print setting of the DM screen lays out the same controls (DialogPrintSettingDm.Rest.cs), with the copy
 		// check box and the focus button it adds in the button row.
 		private void whv()
 		{

@@ -7,6 +7,8 @@ using global::w;
 
 namespace EvviZo
 {
+	// The postcard print setting dialog's controls (InitializeComponent), the saved print setting read and shown, the
+	// printer choice, the print and the preview.
 	public partial class DialogPrintSettingPostCard
 	{
 		private void InitializeComponent()

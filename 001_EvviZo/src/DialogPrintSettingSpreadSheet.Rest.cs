@@ -7,6 +7,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    // The spreadsheet print setting dialog's handlers (the range, the print and its preview) and its controls
+    // (InitializeComponent).
     public partial class DialogPrintSettingSpreadSheet
     {
         /// <summary>

@@ -6,6 +6,8 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+    // The printer dialog's handlers (printer, paper, orientation and tray, saved per printer), the kernel32 memory
+    // calls they use, and its controls (InitializeComponent).
     public partial class DialogPrinterProperty
     {
         /// <summary>

@@ -4,6 +4,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+	// The names the dialog reads (ACCOMMON, ACFUNC, the sales row's column names) and its handlers.
 	public partial class DialogSalesEditCerti
 	{
 		private static class ACCOMMON

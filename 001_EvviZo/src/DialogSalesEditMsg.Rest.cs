@@ -3,6 +3,7 @@ using System.Drawing;
 
 namespace EvviZo
 {
+    // The texts the dialog shows (Constants) and its Load.
     public partial class DialogSalesEditMsg
     {
         /// <summary>

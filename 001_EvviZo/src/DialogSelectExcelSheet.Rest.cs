@@ -4,6 +4,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+	// The workbook's sheets offered (Load) and the dialog's controls (InitializeComponent).
 	public partial class DialogSelectExcelSheet
 	{
 		/// <summary>

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+  // The customer number dialog's handlers and its controls (InitializeComponent).
   public partial class DialogSpreadSheetCustNo
   {
     // Opens at the point given by the caller, with the customer number shown there.

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+  // The spreadsheet filter dialog's handlers and its controls (InitializeComponent).
   public partial class DialogSpreadSheetFilter
   {
     // The current filter is shown: card company list, insurance choice and excluded sales.

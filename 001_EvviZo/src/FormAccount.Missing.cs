@@ -8,11 +8,10 @@ namespace EvviZo
 	{
 		// Members the pieces call that no piece of the class holds; each names its callers (and, for a
 		// handler, the control of FormAccount.Designer.cs it is wired to). Those the screen's controls reach
-		// are written from their callers and from their twins (the single and the multi account, w.ae); the
-		// ones that come only after the spec's tables are read refuse until written, as
-		// FormConsultHistory.Missing.cs does. The open/close labels of the deposit and payment edits show and
-		// hide their edit panels (BillingForm names them Open/CloseDepositEditLabel_Click; the payment
-		// panel's VisibleChanged reacts to it).
+		// do what their callers ask, as their twins in the single and the multi account (w.ae) do; the
+		// ones that come only after the spec's tables are read throw NotSupportedException. The open/close
+		// labels of the deposit and payment edits show and hide their edit panels (BillingForm names them
+		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
 
 		// .4.Designer.cs:76 (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
 		private void vo(object sender, EventArgs e)

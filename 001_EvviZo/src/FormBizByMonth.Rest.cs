@@ -10,6 +10,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    // The monthly report of the fee items: its handlers, the aggregation and its Excel and CSV output, and its
+    // controls (InitializeComponent).
     public partial class FormBizByMonth
     {
         // The screen opens on this month for a range of twelve months.

@@ -6,6 +6,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    // The list of pets or customers with a sale of a fee item: its handlers, the pick-up and its output and
+    // registration, and its controls (InitializeComponent).
     public partial class FormBizCustDataByRyokinNo
     {
         private void FormBizCustDataByRyokinNo_Activated(object sender, EventArgs e)

@@ -8,6 +8,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    // The visit count per staff member: its handlers, the count and its output, and its controls
+    // (InitializeComponent).
     public partial class FormBizVisitCount
     {
         // The visits table that XmlSelect2 fills, and this month as the first range.

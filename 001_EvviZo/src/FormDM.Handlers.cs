@@ -13,7 +13,7 @@ using w;
 
 namespace EvviZo
 {
-	// The DM screen's controls joined to their handlers (InitializeComponent in FormDM.G7.cs sets the fields without
+	// The DM screen's controls joined to their handlers (InitializeComponent in FormDM.Init.cs sets the fields without
 	// the designer's event wrappers), and the handlers no piece holds. The screen's pages: the DM chosen (0), its
 	// search conditions (1), the targets found (2) and their print, file or registration (3).
 	public partial class FormDM

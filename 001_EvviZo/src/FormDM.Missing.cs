@@ -6,8 +6,8 @@ namespace EvviZo
 {
 	public partial class FormDM
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
-		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+		// Members the pieces call that no piece of the class holds; each names its callers. Those whose statements no
+		// piece holds throw NotSupportedException.
 
 		// .7.Designer.cs:96: the constructor's designer call, made (in the VB order) after the fields have their
 		// starting values; the home button is joined to its handler zV here, as the designer's wrapper would.

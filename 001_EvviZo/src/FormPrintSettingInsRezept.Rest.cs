@@ -5,6 +5,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+	// The insurance claim print setting's controls (pxj), the setting read and saved, and whether the print includes
+	// copies.
 	public partial class FormPrintSettingInsRezept
 	{
 		// 画面部品の生成

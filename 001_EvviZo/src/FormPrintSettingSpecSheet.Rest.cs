@@ -7,6 +7,8 @@ using System.Windows.Forms;
 
 namespace EvviZo
 {
+	// The constants, registry reader and types the spec sheet print setting reads (Constants, RegUtil, KarteButton,
+	// SpecSheetPrintData), and its handlers up to the print and the preview.
 	public partial class FormPrintSettingSpecSheet
 	{
 		/// <summary>

@@ -6,6 +6,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+	// The screen's common helpers (Common), its handlers, and the lists of unsettled specs and of today's sales.
 	public partial class FormSpecList
 	{
 		/// <summary>

@@ -9,7 +9,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
-	// The spreadsheet's controls joined to their handlers (InitializeComponent in FormSpreadsheet.G6.cs sets the fields
+	// The spreadsheet's controls joined to their handlers (InitializeComponent in FormSpreadsheet.Init.cs sets the fields
 	// without the designer's event wrappers): the handlers of the pieces by their names and kinds, and the handlers of
 	// the buttons that no piece holds. The pages are day (0), month (1), year (2) and unpaid/deposit (3), as changeTab
 	// numbers them.

@@ -7,8 +7,8 @@ namespace EvviZo
 {
 	public partial class FormSpreadsheet
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
-		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+		// Members the pieces call that no piece of the class holds; each names its callers. Those whose statements no
+		// piece holds throw NotSupportedException.
 
 		// .3.cs:418-427: the calendar of the date boxes, kept through the accessors of .6.Designer.cs as the
 		// other short-named members are.

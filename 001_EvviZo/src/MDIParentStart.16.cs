@@ -5,7 +5,7 @@ namespace EvviZo
 	public partial class MDIParentStart
 	{
 		// Steps the pieces call (UpgradeDatabase, hD, ImportToDatabase, EnsureCommonTables, EnsureExtendedTables)
-		// whose statements are not in this tree: they leave the database as it is.
+		// whose statements the program does not hold: they leave the database as it is.
 		private void wy(SqlCommand command)
 		{
 		}
@@ -118,7 +118,7 @@ namespace EvviZo
 		{
 		}
 
-		// Restoring the monitor files from the backup is not in this tree: nothing is replaced.
+		// The monitor files are not restored from the backup: nothing is replaced, and false is returned.
 		private bool ReplaceMonitorFiles()
 		{
 			return false;

@@ -7,6 +7,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
+    // The fee item aggregation screen (its other piece is _ShinchokuClosing_MiniView.cs): its handlers, the output of
+    // its result, and its controls (InitializeComponent).
     public partial class FormBizRyokinAggr
     {
         // The screen opens on the condition page, for this month, by pet.
