@@ -338,8 +338,8 @@ namespace EvviZo
 		
 		}
 
-		// The handlers the designer wrappers and the constructor wire, and the Load steps. They have no body in this
-		// tree yet; they refuse until written from their callers.
+		// The handlers the designer wrappers and the constructor wire, and the Load steps. No piece holds their
+		// bodies: they throw NotSupportedException.
 
 		// .Designer.cs:102 (btn_prt_setting Click)
 		private void el(object sender, EventArgs e)
