@@ -8,11 +8,10 @@ namespace EvviZo
 	{
 		// Members the pieces call that no piece of the class holds; each names its callers (and, for a
 		// handler, the control of FormAccount.Designer.cs it is wired to). Those the screen's controls reach
-		// are written from their callers and from their twins (the single and the multi account, w.ae); the
-		// ones that come only after the spec's tables are read refuse until written, as
-		// FormConsultHistory.Missing.cs does. The open/close labels of the deposit and payment edits show and
-		// hide their edit panels (BillingForm names them Open/CloseDepositEditLabel_Click; the payment
-		// panel's VisibleChanged reacts to it).
+		// do what their callers ask, as their twins in the single and the multi account (w.ae) do; the
+		// ones that come only after the spec's tables are read throw NotSupportedException. The open/close
+		// labels of the deposit and payment edits show and hide their edit panels (BillingForm names them
+		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
 
 		// .4.Designer.cs:76 (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
 		private void vo(object sender, EventArgs e)
@@ -821,6 +820,30 @@ namespace EvviZo
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
 				dlg.gcy = form.kyd(sequential_no);
 				form.PrintAccountReceipt(dlg);
+			}
+		}
+
+		// Reached from outside the screen: the spec list marks a changed selection (FormSpecList.cs), and the fee
+		// code rounds the outside tax (FormConsultHistory.11.cs, .6.designer.cs).
+		internal bool Change_On_SelectChanged;
+
+		/// <summary>
+		/// 外税額の端数処理 (医院の設定「外税額計算の端数処理方法」に従う)
+		/// </summary>
+		internal static decimal woo(decimal tax)
+		{
+			switch (global::w.ag.GetRoundTypeByOutTax())
+			{
+				case global::w.ag.RoundTypeByOutTax.Round_Ten:
+					return Math.Round(tax / 10m, MidpointRounding.AwayFromZero) * 10m;
+				case global::w.ag.RoundTypeByOutTax.RoundDown_Ten:
+					return Math.Floor(tax / 10m) * 10m;
+				case global::w.ag.RoundTypeByOutTax.RoundDown_One:
+					return Math.Floor(tax);
+				case global::w.ag.RoundTypeByOutTax.FiveRound:
+					return Math.Ceiling(tax - 0.5m);
+				default:
+					return Math.Round(tax, MidpointRounding.AwayFromZero);
 			}
 		}
 	}

@@ -6,8 +6,8 @@ namespace EvviZo
 {
 	public partial class FormDM
 	{
-		// Members the pieces call that no piece of the class holds; each names its callers. Until their bodies are
-		// written from the callers they refuse, as FormConsultHistory.Missing.cs does.
+		// Members the pieces call that no piece of the class holds; each names its callers. Those whose statements no
+		// piece holds throw NotSupportedException.
 
 		// .7.Designer.cs:96: the constructor's designer call, made (in the VB order) after the fields have their
 		// starting values; the home button is joined to its handler zV here, as the designer's wrapper would.
@@ -292,6 +292,13 @@ namespace EvviZo
 		private void d(string text, DataTable table)
 		{
 			throw new NotSupportedException("FormDM.d");
+		}
+
+		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): PrintReport (.8.Designer.cs) prints a report already
+		// built, and no piece builds the DM report and hands it on, so this throws NotSupportedException.
+		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
+		{
+			throw new NotSupportedException("FormDM.DialogPrintSettingDm_End");
 		}
 	}
 }
