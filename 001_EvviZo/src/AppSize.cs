@@ -2,7 +2,7 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The screen size setting the estimate screen is opened with (DialogEstimate's constructor keeps it in
-	/// dpAppSize); none of its members is read in this tree.
+	/// dpAppSize); no code reads its members.
 	/// </summary>
 	internal class AppSize
 	{

@@ -3,8 +3,8 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// Helpers the DM screen's date boxes and its surname box call (FormDM.4.cs:331-375). The surname box's has no
-	/// body in this tree yet; it refuses until written from its callers.
+	/// Helpers the DM screen's date boxes and its surname box call (FormDM.4.cs:331-375). The surname box's
+	/// helper throws NotSupportedException.
 	/// </summary>
 	internal static class CVer
 	{

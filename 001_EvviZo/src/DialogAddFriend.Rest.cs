@@ -28,13 +28,13 @@ namespace EvviZo
 
         private string GetRegisterSql1()
         {
-            return (string)global::g.kk.g5fa() + w.ac.TBL_FRIEND + (string)global::g.kk.g5fb();
+            return (string)global::g.kk.gxbcd() + w.ac.TBL_FRIEND + (string)global::g.kk.gxbce();
         }
 
         // 着信履歴の行に登録した名前を残す
         private string GetRegisterSql2()
         {
-            return (string)global::g.kk.g5fc() + w.ac.TBL_CALLHISTORY + (string)global::g.kk.g5fd();
+            return (string)global::g.kk.gxbcf() + w.ac.TBL_CALLHISTORY + (string)global::g.kk.gxbcg();
         }
     }
 }

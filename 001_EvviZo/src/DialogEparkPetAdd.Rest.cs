@@ -96,7 +96,7 @@ namespace EvviZo
             this.Close();
         }
 
-        // The registration statement of the EPARK pet is not in this tree.
+        // The registration statement of the EPARK pet: throws NotSupportedException.
         private string CreateSql()
         {
             throw new NotSupportedException("DialogEparkPetAdd.CreateSql");

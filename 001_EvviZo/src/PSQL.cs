@@ -4,8 +4,8 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The column index table of the sales rows FormCustInfo___.cs reads (F(row): the spec text of a sales row) and the
-	/// date key format of the sales operation table. The indexes are not in this tree; they refuse until written from
-	/// their callers.
+	/// date key format of the sales operation table. The indexes throw
+	/// NotSupportedException.
 	/// </summary>
 	internal static class PSQL
 	{

@@ -5,7 +5,7 @@ namespace EvviZo
 	/// <summary>
 	/// Insurance rule codes of the accounting screen (FormAccount.8.cs:558-571): the calculation method and the
 	/// plan code heads of the benefit-based rules. Like the other plan code heads (g.kk yhg/yhh/yhi in
-	/// FormAccount.6.designer.cs) their text is not readable in this tree; until it is they refuse.
+	/// FormAccount.6.designer.cs) their text is hidden; they throw NotSupportedException.
 	/// </summary>
 	internal static class cls_Ins
 	{

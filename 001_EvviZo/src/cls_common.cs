@@ -4,8 +4,8 @@ using System.Drawing;
 namespace EvviZo
 {
 	/// <summary>
-	/// Helpers of the accounting print and the journal tool launch (FormAccount.8.cs). They have no body in
-	/// this tree yet; they refuse until written from their callers.
+	/// Helpers of the accounting print and the journal tool launch (FormAccount.8.cs). They throw
+	/// NotSupportedException.
 	/// </summary>
 	internal static class cls_common
 	{

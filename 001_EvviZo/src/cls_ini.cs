@@ -4,7 +4,7 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The saved print settings the accounting print reads (FormAccount.8.cs:401-405). The value names are
-	/// those of w.ac; the reader has no body in this tree yet and refuses until written from its callers.
+	/// those of w.ac; the reader throws NotSupportedException.
 	/// </summary>
 	internal static class cls_ini
 	{

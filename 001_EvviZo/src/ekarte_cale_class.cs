@@ -7,7 +7,7 @@ namespace EvviZo
 	/// <summary>
 	/// Helpers of the karte item list's input boxes (UserCtrlEkarteItemList): the box's font size, and the pop-up
 	/// handling of a box over the grid. The font size is read and set on the box's own font; the pop-up handling
-	/// has no body in this tree yet and refuses until written from its callers.
+	/// throws NotSupportedException.
 	/// </summary>
 	internal static class ekarte_cale_class
 	{

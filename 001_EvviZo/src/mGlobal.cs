@@ -4,7 +4,7 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The login state and the terminal name/ID the sales export writes into its file header (FormSpreadsheet.4.cs:57-180).
-	/// They have no body in this tree yet; they refuse until written from their callers.
+	/// They throw NotSupportedException.
 	/// </summary>
 	internal static class mGlobal
 	{

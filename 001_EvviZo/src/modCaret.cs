@@ -6,7 +6,7 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The caret of the medical memo's active text box (DialogEkarteMedicalMemo). The selection length is set on the
-	/// box; the caret calls have no body in this tree yet and refuse until written from their callers.
+	/// box; the caret calls throw NotSupportedException.
 	/// </summary>
 	internal static class modCaret
 	{

@@ -4,8 +4,8 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The column names of the consultation history and comment tables the karte's medical memo reads
-	/// (DialogEkarteMedicalMemo). They are not in this tree; they refuse until written from
-	/// their callers.
+	/// (DialogEkarteMedicalMemo). They throw
+	/// NotSupportedException.
 	/// </summary>
 	internal static class modHorseKarte
 	{

@@ -9,42 +9,42 @@ namespace g
     {
         internal static object KeikaHeaderCol1()
         {
-            return kk.g12aa();
+            return kk.gxbcp();
         }
 
         internal static object KeikaHeaderCol2()
         {
-            return kk.g12ab();
+            return kk.gxbcq();
         }
 
         internal static object KeikaHeaderCol3_4()
         {
-            return kk.g12ac();
+            return kk.gxbcr();
         }
 
         internal static object KeikaHeaderCol5_6()
         {
-            return kk.g12ad();
+            return kk.gxbcs();
         }
 
         internal static object KeikaHeaderCol8_9()
         {
-            return kk.g12ae();
+            return kk.gxbct();
         }
 
         internal static object KeikaHeaderCol10()
         {
-            return kk.g12af();
+            return kk.gxbcu();
         }
 
         internal static object KeikaHeaderCol11()
         {
-            return kk.g12ag();
+            return kk.gxbcv();
         }
 
         internal static object KeikaHeaderCol12()
         {
-            return kk.g12ah();
+            return kk.gxbcw();
         }
 
         internal const int PageMax = 10000;

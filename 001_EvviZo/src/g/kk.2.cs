@@ -26521,17 +26521,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 733988, 32);
         }
 
-        internal static object g5pa()
+        internal static object gxbca()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 734020, 32);
         }
 
-        internal static object g5pb()
+        internal static object gxbcb()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 734052, 32);
         }
 
-        internal static object g5pc()
+        internal static object gxbcc()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 734084, 32);
         }
@@ -28241,22 +28241,22 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 744996, 32);
         }
 
-        internal static object g7aa()
+        internal static object gxbch()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745028, 32);
         }
 
-        internal static object g7ab()
+        internal static object gxbci()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745060, 32);
         }
 
-        internal static object g7ac()
+        internal static object gxbcj()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745092, 32);
         }
 
-        internal static object g7ad()
+        internal static object gxbck()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745124, 32);
         }
@@ -28351,22 +28351,22 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745700, 32);
         }
 
-        internal static object g5fa()
+        internal static object gxbcd()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745732, 32);
         }
 
-        internal static object g5fb()
+        internal static object gxbce()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745764, 32);
         }
 
-        internal static object g5fc()
+        internal static object gxbcf()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745796, 32);
         }
 
-        internal static object g5fd()
+        internal static object gxbcg()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 745828, 32);
         }
@@ -28656,17 +28656,17 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747652, 32);
         }
 
-        internal static object g11aa()
+        internal static object gxbcl()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747684, 32);
         }
 
-        internal static object g11ab()
+        internal static object gxbcm()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747716, 32);
         }
 
-        internal static object g11ac()
+        internal static object gxbcn()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747748, 32);
         }
@@ -29227,47 +29227,47 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751300, 32);
         }
 
-        internal static object g12aa()
+        internal static object gxbcp()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751332, 32);
         }
 
-        internal static object g12ab()
+        internal static object gxbcq()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751364, 32);
         }
 
-        internal static object g12ac()
+        internal static object gxbcr()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751396, 32);
         }
 
-        internal static object g12ad()
+        internal static object gxbcs()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751428, 32);
         }
 
-        internal static object g12ae()
+        internal static object gxbct()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751460, 32);
         }
 
-        internal static object g12af()
+        internal static object gxbcu()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751492, 32);
         }
 
-        internal static object g12ag()
+        internal static object gxbcv()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751524, 32);
         }
 
-        internal static object g12ah()
+        internal static object gxbcw()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751556, 32);
         }
 
-        internal static object g11ad()
+        internal static object gxbco()
         {
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 751588, 32);
         }

@@ -104,7 +104,7 @@ namespace w
         internal static int xjl()
         {
             int number = 0;
-            string text = t((string)global::g.kk.g7ad()).Trim();
+            string text = t((string)global::g.kk.gxbck()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);
@@ -143,19 +143,19 @@ namespace w
         // ポイントを使う
         internal static bool IsPointEnabled()
         {
-            return ClinicOptionFlag(Conversions.ToString(global::g.kk.g5pa()));
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.gxbca()));
         }
 
         // カード払いの見出しを「電子マネー」にする
         internal static bool IsCardCaptionAlt()
         {
-            return ClinicOptionFlag(Conversions.ToString(global::g.kk.g5pb()));
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.gxbcb()));
         }
 
         // 預り金の入力欄へ自動でフォーカスする
         internal static bool IsAutoFocusCalc()
         {
-            return ClinicOptionFlag(Conversions.ToString(global::g.kk.g5pc()));
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.gxbcc()));
         }
 
         private static bool ClinicOptionFlag(string column)

@@ -18,9 +18,9 @@ namespace App.Settings
         internal const string ExeExtension = ".exe";
 
         // Result file the web connector writes for the Anicom approval request (DialogInsAnicom).
-        internal static readonly string G = Conversions.ToString(ResourceStrings.g7aa());
+        internal static readonly string G = Conversions.ToString(ResourceStrings.gxbch());
 
         // Result file the web connector writes for the iPet approval request (DialogInsIPet).
-        internal static readonly string H = Conversions.ToString(ResourceStrings.g7ab());
+        internal static readonly string H = Conversions.ToString(ResourceStrings.gxbci());
     }
 }

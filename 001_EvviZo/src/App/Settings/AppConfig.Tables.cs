@@ -177,10 +177,10 @@ namespace App.Settings
         }
 
         // The schema and tables of the estimates (DialogEstimate).
-        internal static readonly string DbSchema = Conversions.ToString(ResourceStrings.g11aa());
+        internal static readonly string DbSchema = Conversions.ToString(ResourceStrings.gxbcl());
 
-        internal static readonly string EstimateTable = Conversions.ToString(ResourceStrings.g11ab());
+        internal static readonly string EstimateTable = Conversions.ToString(ResourceStrings.gxbcm());
 
-        internal static readonly string SettingTable = Conversions.ToString(ResourceStrings.g11ac());
+        internal static readonly string SettingTable = Conversions.ToString(ResourceStrings.gxbcn());
     }
 }

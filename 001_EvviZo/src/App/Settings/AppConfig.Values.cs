@@ -24,7 +24,7 @@ namespace App.Settings
         internal static readonly string EformTemplateWordCat = Conversions.ToString(ResourceStrings.gxbzy());
 
         // Service code sent in the iPet online request.
-        internal static readonly string ua = Conversions.ToString(ResourceStrings.g7ac());
+        internal static readonly string ua = Conversions.ToString(ResourceStrings.gxbcj());
 
         // The customer and user whose spec details DialogSpecDetailPaste reads (get_detail_data,
         // get_est_detail_data); null until set, which the queries send as an empty string.
@@ -32,6 +32,6 @@ namespace App.Settings
         internal static string UserId;
 
         // w/ae.3.cs:473 (a hidden part of the sales entry's record key)
-        internal static readonly string ub = Conversions.ToString(ResourceStrings.g11ad());
+        internal static readonly string ub = Conversions.ToString(ResourceStrings.gxbco());
     }
 }
