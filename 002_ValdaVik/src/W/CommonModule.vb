@@ -30,4 +30,10 @@ Partial Friend Class CommonModule
     Friend Shared Sub tbx_all_SelectText(sender As Object, e As EventArgs)
         Global.W.W.SelectAll(sender, e)
     End Sub
+    Friend Shared Sub ChangeControlImeMode(sender As Object, e As EventArgs)
+        Global.W.W.ChangeControlImeMode(sender, e)
+    End Sub
+    Friend Shared Sub DspChangeHanToZen(sender As Object, e As KeyPressEventArgs)
+        Global.W.W.DspChangeHanToZen(sender, e)
+    End Sub
 End Class

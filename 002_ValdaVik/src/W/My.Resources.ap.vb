@@ -1477,5 +1477,10 @@ Namespace Global.ValdaVik.My.Resources
                 Return Global.W.ap.kah()
             End Get
         End Property
+        Friend Shared ReadOnly Property Ο() As String
+            Get
+                Return Global.W.ap.Ο()
+            End Get
+        End Property
     End Class
 End Namespace

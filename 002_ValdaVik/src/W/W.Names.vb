@@ -1,5 +1,6 @@
 Namespace Global.W
-    ' The callers name W.W's helpers also as W.Name: this module makes those names reach W.W.
+    ' The callers name W.W's helpers, the main connection and some table names also as W.Name: this module
+    ' makes those names reach W.W and W.ad.
     Friend Module WNames
         Public Sub ShowNotice(msg As String, parent As System.Windows.Forms.Form)
             W.ShowNotice(msg, parent)
@@ -43,5 +44,95 @@ Namespace Global.W
         Public Function GetAvailableSerialPort() As List(Of String)
             Return W.GetAvailableSerialPort()
         End Function
+        Public Sub TextBoxByteSizeLimit(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+            W.TextBoxByteSizeLimit(sender, e)
+        End Sub
+        Public Sub ati(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+            W.ati(sender, e)
+        End Sub
+        Public Function 不發出聲音作業完成並顯示要顯示的訊息視窗(ByVal text As String) As System.Windows.Forms.DialogResult
+            Return W.不發出聲音作業完成並顯示要顯示的訊息視窗(text)
+        End Function
+        Public Function 不發出聲音作業完成並顯示要顯示的訊息視窗(ByVal text As String, ByVal caption As String, ByVal buttons As System.Windows.Forms.MessageBoxButtons, ByVal icon As System.Windows.Forms.MessageBoxIcon) As System.Windows.Forms.DialogResult
+            Return W.不發出聲音作業完成並顯示要顯示的訊息視窗(text, caption, buttons, icon)
+        End Function
+        Public ReadOnly Property cn As String
+            Get
+                Return ad.W
+            End Get
+        End Property
+        Public ReadOnly Property MST_TABOO As String
+            Get
+                Return ad.MST_TABOO
+            End Get
+        End Property
+        Public Sub TextBoxEnter(sender As Object, e As System.EventArgs)
+            W.TextBoxEnter(sender, e)
+        End Sub
+        Public Sub TextBoxEnterEvent(sender As Object, e As System.EventArgs)
+            W.TextBoxEnterEvent(sender, e)
+        End Sub
+        Public Sub ChangeControlBackColor_Enter_second(sender As Object, e As System.EventArgs)
+            W.ChangeControlBackColor_Enter_second(sender, e)
+        End Sub
+        Public Sub InputControlKatakana(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+            W.InputControlKatakana(sender, e)
+        End Sub
+        Public Sub CheckHalfTextWithCancel(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+            W.CheckHalfTextWithCancel(sender, e)
+        End Sub
+        Public Sub ChangeControlBackColor_KeyPress_HanksuAlpah(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+            W.ChangeControlBackColor_KeyPress_HanksuAlpah(sender, e)
+        End Sub
+        Public Sub ReLoadTables(tblname As String)
+            W.ReLoadTables(tblname)
+        End Sub
+        Public Sub ath(sender As Object, e As System.EventArgs)
+            W.ath(sender, e)
+        End Sub
+        ' メイン DB の接続文字列 (W.ad.W)
+        Public ReadOnly Property DB_ConnectString As String
+            Get
+                Return ad.W
+            End Get
+        End Property
+        Public Sub SelectAllText_EnterClick(sender As Object, e As System.EventArgs)
+            W.SelectAllText_EnterClick(sender, e)
+        End Sub
+        Public Sub KeyPress_JanStexCheck(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+            W.KeyPress_JanStexCheck(sender, e)
+        End Sub
+        ' メイン DB の接続文字列 (W.ad.W)
+        Public ReadOnly Property DB As String
+            Get
+                Return ad.W
+            End Get
+        End Property
+        Public ReadOnly Property MST_BLOOD_EXAM_EVAL As String
+            Get
+                Return ad.MST_BLOOD_EXAM_EVAL
+            End Get
+        End Property
+        Public ReadOnly Property MST_BLOOD_EXAM_FINDING As String
+            Get
+                Return ad.MST_BLOOD_EXAM_FINDING
+            End Get
+        End Property
+        ' 患者テーブル (診療側、検査評価の既定値は PTID -9999 の行)
+        Public Const SYS_PATIENTS As String = "SYS_PATIENTS"
+        Public Function bcd() As ad.ProductType
+            Return W.bcd()
+        End Function
+        ''' <summary>
+        ''' 通知を表示する。caption の画面が閉じるところなので、その呼び出し元の上に出す
+        ''' </summary>
+        Public Sub ShowNotice(msg As String, caption As String)
+            For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
+                If f.Text = caption Then
+                    W.ShowNotice(msg, If(f.Owner, f))
+                    Exit Sub
+                End If
+            Next
+        End Sub
     End Module
 End Namespace

@@ -1,6 +1,6 @@
-' My.Resources names of group B (prevention masters): the readable names hold their own text (the rabies
-' notice comments' SQL pieces and MST_PRT_SETTING columns, messages, the manufacturer dialog's names and
-' captions); the obfuscated names read the hidden string table W.ap.
+' My.Resources.Resources: the names the prevention masters use. The readable names hold their own text (the
+' rabies notice comments' SQL pieces and MST_PRT_SETTING columns, messages); the obfuscated names read the
+' hidden string table W.ap.
 Namespace Global.ValdaVik.My.Resources
 
     Partial Friend Module Resources
@@ -276,63 +276,5 @@ Namespace Global.ValdaVik.My.Resources
             End Get
         End Property
     End Module
-
-    Friend NotInheritable Class PCKLibDB
-        Friend Shared ReadOnly Property Manufacture() As String
-            Get
-                Return "製造元"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property addEditMaker() As String
-            Get
-                Return "製造元の追加・編集"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property btn_ok() As String
-            Get
-                Return "btn_ok"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property button1() As String
-            Get
-                Return "Panel1"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property buttonCancel() As String
-            Get
-                Return "btn_cancel"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property buttonCancel2() As String
-            Get
-                Return "キャンセル"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property buttonOK() As String
-            Get
-                Return "OK"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property fontName() As String
-            Get
-                Return "ＭＳ ゴシック"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property maker() As String
-            Get
-                Return "tbx_manufacturer"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property tbx_maker() As String
-            Get
-                Return "DialogPvntKyokenManufacturerAddEdit"
-            End Get
-        End Property
-        Friend Shared ReadOnly Property term_of_payment() As String
-            Get
-                Return "Label2"
-            End Get
-        End Property
-    End Class
 
 End Namespace
