@@ -1,5 +1,5 @@
 ''' <summary>
-''' The clinic, staff and customer masters FormMain opens (issue 13). Each test opens its screen
+''' The clinic, staff and customer masters FormMain opens. Each test opens its screen
 ''' through FormMain's button handler and works it against the SQL Server stand-in; where the
 ''' screen's SQL or text is hidden (W.ap) it checks that the screen runs up to there and what its
 ''' own code does next.

@@ -2,7 +2,7 @@ Imports C1.Win.C1FlexGrid
 Imports ValdaVik
 
 ''' <summary>
-''' Issue 15: the fee master, fee sets, diagnosis names, accounting and record print settings,
+''' The fee master, fee sets, diagnosis names, accounting and record print settings,
 ''' each opened from its FormMain screen the way the button handler opens it, against the SQL stand-in.
 ''' </summary>
 Public Class FeeMasterTests
@@ -274,7 +274,7 @@ Public Class FeeMasterTests
         Assert.IsAssignableFrom(Of SqlClient.SqlException)(failure)
     End Sub
 
-    ''' <summary>Issue 3: a workbook the fee file export writes opens again with the same cells. The
+    ''' <summary>A workbook the fee file export writes opens again with the same cells. The
     ''' export button cannot be reached (the dialog's Load selects the category by a hidden column
     ''' name), so the test hands the export's own Excel writer a fee table and reads the file back.</summary>
     <Fact>

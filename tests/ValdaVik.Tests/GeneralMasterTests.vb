@@ -1,5 +1,5 @@
 ''' <summary>
-''' The general masters FormMain opens (issue 13): reservations, other settings, image categories,
+''' The general masters FormMain opens: reservations, other settings, image categories,
 ''' the movie folder, cautions and user flags. Each test opens its screen through FormMain's button
 ''' handler and works it with its own buttons against the SQL Server stand-in.
 ''' </summary>

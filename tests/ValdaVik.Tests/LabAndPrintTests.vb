@@ -1,5 +1,5 @@
 ''' <summary>
-''' Lab tests and blood exams, DM, insurance and printing (issue 16): each screen opened as FormMain's
+''' Lab tests and blood exams, DM, insurance and printing: each screen opened as FormMain's
 ''' handler opens it, driven through its own buttons against the SQL Server stand-in.
 ''' </summary>
 Public Class LabAndPrintTests
@@ -42,11 +42,11 @@ Public Class LabAndPrintTests
                                           End Sub)
             ' Shown reads the printers' paper names against a maker's name that is hidden text (W.ap): choosing
             ' the printer shows that failure in a message, and the paper list then stops there.
-            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(print, "FormPrint_Shown", print, EventArgs.Empty))
+            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(print, "FormPrint_Shown", print, EventArgs.Empty))
             Assert.IsType(Of ArgumentNullException)(stop1.InnerException)
             Assert.Equal(1, driver.Messages.Count)
             controlsBefore = print.Controls.Count
-            L16.CallWith(print, "btn_print_preview_Click", print, EventArgs.Empty)
+            CallWith(print, "btn_print_preview_Click", print, EventArgs.Empty)
             controlsAfter = print.Controls.Count
             Assert.Empty(driver.Errors)
             Assert.Equal({"FormPrintPreview"}, driver.Driven)
@@ -84,7 +84,7 @@ Public Class LabAndPrintTests
                                                 Member(Of TextBox)(f, "tbx_geriatric").Text = "9"
                                                 Member(Of Button)(f, "btn_ok").PerformClick()
                                             End Sub)
-            L16.CallWith(typical, "btn_age_Click", typical, EventArgs.Empty)
+            CallWith(typical, "btn_age_Click", typical, EventArgs.Empty)
             Assert.Empty(driver.Errors)
             Assert.Equal(1, driver.Messages.Count)
             Assert.Single(OpenNotices())
@@ -110,7 +110,7 @@ Public Class LabAndPrintTests
                                              Member(Of CheckBox)(f, "cbx_is_use3").Checked = True
                                              Member(Of Button)(f, "btn_ok").PerformClick()
                                          End Sub)
-            L16.CallWith(typical, "btn_user_Click", typical, EventArgs.Empty)
+            CallWith(typical, "btn_user_Click", typical, EventArgs.Empty)
             Assert.Empty(driver.Errors)
             Assert.Equal(1, driver.Messages.Count)
             Assert.Single(OpenNotices())
@@ -161,14 +161,14 @@ Public Class LabAndPrintTests
         Sql("INSERT INTO MST_BLOOD_EXAM_FORMAT (CRC_KEY, ITEM_KEY, INTERNAL_FORMAT_NUM) VALUES (7, 1, 1)")
         Using format As New ValdaVik.FormKensaFormat
             ' Load reads the formats with their plain join.
-            L16.CallWith(format, "FormKensaFormat_Load", format, EventArgs.Empty)
+            CallWith(format, "FormKensaFormat_Load", format, EventArgs.Empty)
             Assert.Equal(1, DirectCast(Member(Of Object)(format, "_dt"), DataTable).Rows.Count)
             ' Shown sorts them by columns whose names are hidden text (W.ap): it stops there.
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(format, "FormKensaFormat_Shown", format, EventArgs.Empty))
+            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(format, "FormKensaFormat_Shown", format, EventArgs.Empty))
             Assert.IsType(Of ArgumentNullException)(ex.InnerException)
             ' The arrow part of the new-format button opens the choice list, which unfolds from 5 px on its timer.
             Dim button = Member(Of Button)(format, "ddbtn_new_format")
-            L16.CallWith(format, "btn_new_format_MouseClick", button, New MouseEventArgs(MouseButtons.Left, 1, button.Width - 5, 5, 0))
+            CallWith(format, "btn_new_format_MouseClick", button, New MouseEventArgs(MouseButtons.Left, 1, button.Width - 5, 5, 0))
             Dim list = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "DropDownItemKensa")
             Dim until = Date.Now.AddSeconds(5)
             Do While list.Height < 42 AndAlso Date.Now < until
@@ -199,7 +199,7 @@ Public Class LabAndPrintTests
             comment.CreateControl()
             ' Load reads MST_DM_COMMENT and puts the six comment kinds in the left grid; selecting the first
             ' raises SelChange, whose comment filter is hidden text (W.ap): the handler stops there.
-            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(comment, "FormDmComment_Load", comment, EventArgs.Empty))
+            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(comment, "FormDmComment_Load", comment, EventArgs.Empty))
             Assert.IsType(Of SyntaxErrorException)(stop1.InnerException)
             Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(comment, "c1fg_type")
             Assert.Equal(grid.Rows.Fixed + 6, grid.Rows.Count)
@@ -219,7 +219,7 @@ Public Class LabAndPrintTests
     <Fact>
     Public Sub DmLabel_LoadStopsAtItsHiddenPositionSql()
         Using label As New ValdaVik.FormDmLabel
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(label, "FormDmLabel_Load", label, EventArgs.Empty))
+            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(label, "FormDmLabel_Load", label, EventArgs.Empty))
             Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
         End Using
         Assert.Equal(0L, Count("MST_PRT_POS"))
@@ -229,7 +229,7 @@ Public Class LabAndPrintTests
     Public Sub DmPostCard_WarnsAndClosesWithoutItsLayoutFile()
         Using card As New ValdaVik.FormDmPostCard, driver As New ScreenDriver(20)
             ' The layout file's name is hidden text, so Load finds no file, warns and closes.
-            L16.CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
+            CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
             Assert.Equal(1, driver.Messages.Count)
             Assert.Equal(0, DirectCast(Member(Of Object)(card, "m_table1"), DataTable).Rows.Count)
         End Using
@@ -238,13 +238,13 @@ Public Class LabAndPrintTests
     <Fact>
     Public Sub Ins_AllInsurersOpenWithoutAnEditionAndTheirDialogStopsAtHiddenSql()
         Using ins As New ValdaVik.FormIns
-            L16.CallWith(ins, "Form_Load", ins, EventArgs.Empty)
+            CallWith(ins, "Form_Load", ins, EventArgs.Empty)
             ' No edition in the registry: the edition check leaves all three insurers.
             Assert.True(Member(Of Button)(ins, "btn_anicom").Enabled)
             Assert.True(Member(Of Button)(ins, "btn_ipet").Enabled)
             Assert.True(Member(Of Button)(ins, "btn_pf").Enabled)
             Using dialog As New ValdaVik.DialogIns(ValdaVik.FormIns.InsType.Anicom)
-                Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() L16.CallWith(dialog, "DialogIns_Load", dialog, EventArgs.Empty))
+                Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(dialog, "DialogIns_Load", dialog, EventArgs.Empty))
                 Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
             End Using
         End Using

@@ -2,7 +2,7 @@ Imports C1.Win.C1FlexGrid
 Imports ValdaVik
 
 ''' <summary>
-''' Issue 14: the prevention masters (vaccines, heartworm, flea and tick, rabies) and the prevention
+''' The prevention masters (vaccines, heartworm, flea and tick, rabies) and the prevention
 ''' print settings, each opened from FormMain's button handler the way a click opens it, against the
 ''' SQL stand-in. Where a screen's SQL or text is hidden (W.ap) the test checks where it stops.
 ''' </summary>
@@ -56,7 +56,7 @@ Public Class PreventionMasterTests
         Assert.Equal({"Rabivac", "Nobivac"}, listed)
         Assert.Equal({"Rabivac N", "Nobivac", "Rabisin"}, Names("SELECT ProductName FROM PvntKyoken_ProductName ORDER BY Seq"))
 
-        ' Issue 4: the rows written above are read back by the rabies screen opened again (its own
+        ' The rows written above are read back by the rabies screen opened again (its own
         ' SELECT, shown in its grid).
         Using main As New FormMain, d As New ScreenDriver
             d.On(Of FormPvntKyoken)(Sub(f)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 17 jobs: number (call) display with its port and friend buttons, hospital card, system
+''' The number (call) display with its port and friend buttons, hospital card, system
 ''' passwords and the e-chart masters, each opened as FormMain's handler opens it, against the SQL
 ''' Server stand-in. The registration, licence, product and password checks stay in force.
 ''' </summary>
@@ -24,7 +24,7 @@ Public Class SystemMasterTests
                     afterOk = f.DialogResult
                     Member(Of Button)(f, "btn_cancel").PerformClick()
                 End Sub)
-            Assert.Null(I17Events.Click(main, "btn_Etc7_Click"))
+            Assert.Null(FormEvents.Click(main, "btn_Etc7_Click"))
             ' Load reads MST_ND with hidden SQL (W.ap) and shows its message; after the confirm
             ' dialog the update's SQL is hidden too, so the save shows its error and stays open.
             Assert.Equal({"FormNumberDisplay", "MessageBoxForm", "DialogNumDispUpdWarn", "DialogNumDispConfirm", "MessageBoxForm"}, d.Seen.ToArray())
@@ -61,8 +61,8 @@ Public Class SystemMasterTests
             Member(Of Label)(form, "lbl_aloha_port_no2").Text = "COM7"
             ' The aloha panel is hidden until an adapter is chosen, so the handler is called as the
             ' button's click would call it.
-            Assert.Null(I17Events.Click(form, "btn_port_no_Click", Member(Of Button)(form, "btn_port_no")))
-            Assert.Null(I17Events.Click(form, "btn_port_no_Click", Member(Of Button)(form, "btn_aloha_port2")))
+            Assert.Null(FormEvents.Click(form, "btn_port_no_Click", Member(Of Button)(form, "btn_port_no")))
+            Assert.Null(FormEvents.Click(form, "btn_port_no_Click", Member(Of Button)(form, "btn_aloha_port2")))
             Assert.Equal({"COM3", "15", "True", "COM7", "15", "True"}, asked.ToArray())
             Assert.Equal("COM3", Member(Of Label)(form, "lbl_port_no1").Text)
             Assert.Equal("COM7", Member(Of Label)(form, "lbl_aloha_port_no2").Text)
@@ -76,7 +76,7 @@ Public Class SystemMasterTests
             form.Show()
             ' FormFriend's designer fills its filter list with hidden texts (W.ap msg243-247), so
             ' the list screen stops while it is built; the stored rows stay as they were.
-            Dim ex = I17Events.Click(form, "btn_friend_db_Click")
+            Dim ex = FormEvents.Click(form, "btn_friend_db_Click")
             Assert.IsType(Of ArgumentNullException)(ex)
             Assert.Contains("FormFriend.InitializeComponent", ex.StackTrace)
         End Using
@@ -88,12 +88,12 @@ Public Class SystemMasterTests
         Using form As New ValdaVik.FormHospCard, d As New ModalDriver
             ' The settings row is added through the readable SQL; the card's default row is
             ' written by hidden SQL (W.ap), so reading it back finds none.
-            Dim ex = I17Events.Load(form)
+            Dim ex = FormEvents.Load(form)
             Assert.IsType(Of IndexOutOfRangeException)(ex)
             Assert.Contains("ReadDefault", ex.StackTrace)
             ' The print's layout file name is hidden too (Language.get), so printing stops where
             ' the layout path is built, before the preview.
-            ex = I17Events.Click(form, "btn_print_front_Click")
+            ex = FormEvents.Click(form, "btn_print_front_Click")
             Assert.IsType(Of ArgumentNullException)(ex)
             Assert.Contains("btn_print_front_Click", ex.StackTrace)
             Assert.Empty(d.Seen)
@@ -156,7 +156,7 @@ Public Class SystemMasterTests
     <Fact>
     Public Sub EkarteMedicalTerm_StopsWhileBuiltAtItsHiddenGridLayout()
         Using main As New ValdaVik.FormMain, d As New ModalDriver
-            Dim ex = I17Events.Click(main, "btn_etc9_Click")
+            Dim ex = FormEvents.Click(main, "btn_etc9_Click")
             Assert.IsType(Of ArgumentNullException)(ex)
             Assert.Contains("FormEkarteMedicalTerm.InitializeComponent", ex.StackTrace)
             Assert.Empty(d.Seen)
@@ -169,13 +169,13 @@ Public Class SystemMasterTests
             ' GetInitData reads hidden tables (W.ad.T/Z/h) and swallows the failure, so Shown
             ' finds no columns to sort the list by. (Load and Shown are raised as ShowDialog
             ' raises them; an exception out of Mono's modal loop would upset the later tests.)
-            Assert.Null(I17Events.Load(list))
-            Dim ex = I17Events.Raise(list, "OnShown")
+            Assert.Null(FormEvents.Load(list))
+            Dim ex = FormEvents.Raise(list, "OnShown")
             Assert.IsType(Of IndexOutOfRangeException)(ex)
             Assert.Contains("AddGridRow", ex.StackTrace)
             ' The file in/out dialog opens on the (empty) lists; closed unchanged, nothing is taken over.
             d.On(Of ValdaVik.DialogEkartePrescriptionFile)(Sub(f) f.DialogResult = DialogResult.Cancel)
-            Assert.Null(I17Events.Click(list, "btn_file_io_Click"))
+            Assert.Null(FormEvents.Click(list, "btn_file_io_Click"))
             Assert.Contains("DialogEkartePrescriptionFile", d.Seen)
         End Using
         Dim prescriptions As New DataTable
@@ -184,7 +184,7 @@ Public Class SystemMasterTests
             Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
             Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
             Assert.Equal("", Member(Of Label)(dlg, "lbl_ryokin_name").Text)
-            Dim ex = I17Events.Click(dlg, "btn_ok_Click")
+            Dim ex = FormEvents.Click(dlg, "btn_ok_Click")
             Assert.IsType(Of ArgumentNullException)(ex)
             Assert.Equal(DialogResult.None, dlg.DialogResult)
         End Using
@@ -194,12 +194,12 @@ Public Class SystemMasterTests
     <Fact>
     Public Sub EkarteInquiryTemplates_LoadStopsAtItsHiddenSelect()
         Using tpl As New ValdaVik.DialogEkarteInquiryTpl, d As New ModalDriver
-            Dim ex = I17Events.Load(tpl)
+            Dim ex = FormEvents.Load(tpl)
             Assert.IsType(Of InvalidOperationException)(ex)
             Assert.Contains("DialogEkarteInquiryTpl_Load", ex.StackTrace)
         End Using
         Using main As New ValdaVik.FormMain, d As New ModalDriver
-            Assert.NotNull(I17Events.Click(main, "btn_etc11_Click"))
+            Assert.NotNull(FormEvents.Click(main, "btn_etc11_Click"))
         End Using
     End Sub
 End Class

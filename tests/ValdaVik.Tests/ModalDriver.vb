@@ -79,32 +79,3 @@ Public NotInheritable Class ModalDriver
         Next
     End Sub
 End Class
-
-''' <summary>Calls a form's event handlers and protected event raisers by name.</summary>
-Public NotInheritable Class I17Events
-    Private Const Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public
-
-    ''' <summary>Runs handler(sender, EventArgs.Empty) as the designer's wiring would; returns what it throws.</summary>
-    Public Shared Function Click(target As Object, handler As String, Optional sender As Object = Nothing) As Exception
-        Return Invoke(target, target.GetType().GetMethod(handler, Flags), {sender, EventArgs.Empty})
-    End Function
-
-    ''' <summary>Raises Load (OnLoad) as Show would; returns what its handlers throw.</summary>
-    Public Shared Function Load(form As Form) As Exception
-        Return Raise(form, "OnLoad")
-    End Function
-
-    ''' <summary>Raises an event through its protected raiser (OnLoad, OnShown ...); returns what its handlers throw.</summary>
-    Public Shared Function Raise(form As Form, raiser As String) As Exception
-        Return Invoke(form, GetType(Form).GetMethod(raiser, Flags), {EventArgs.Empty})
-    End Function
-
-    Private Shared Function Invoke(target As Object, m As System.Reflection.MethodInfo, args As Object()) As Exception
-        Try
-            m.Invoke(target, args)
-            Return Nothing
-        Catch ex As System.Reflection.TargetInvocationException
-            Return ex.InnerException
-        End Try
-    End Function
-End Class
