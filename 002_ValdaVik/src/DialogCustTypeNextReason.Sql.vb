@@ -1,4 +1,5 @@
-' DialogCustTypeNextReason: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogCustTypeNextReason: the SQL that writes the customer types and next-visit reasons back (delete the rows gone
+' from a list, update the rest), values as parameters; the column names are the hidden table W.ap.
 Partial Class DialogCustTypeNextReason
 
 

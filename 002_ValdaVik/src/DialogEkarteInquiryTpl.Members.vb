@@ -1,4 +1,5 @@
-' DialogEkarteInquiryTpl: names its pieces use and none declares. RS and Ea are the hidden table W.ap, Util hands on to W.W and W.ad.
+' DialogEkarteInquiryTpl: the names its pieces use (RS and Ea are the hidden table W.ap, Util hands on to W.W and
+' W.ad) and the delete SQL of the estimate kinds.
 Partial Public Class DialogEkarteInquiryTpl
     Private NotInheritable Class RS
         Friend Shared ReadOnly Property CBnrItbDellCol() As String

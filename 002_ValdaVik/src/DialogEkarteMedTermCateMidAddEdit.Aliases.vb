@@ -1,4 +1,5 @@
-' DialogEkarteMedTermCateMidAddEdit: names its pieces use and none declares. Resources.Res is the hidden table W.ap; handlers hand on to W.W.
+' DialogEkarteMedTermCateMidAddEdit: the names its pieces use. Resources.Res is the hidden table W.ap; the two
+' input handlers hand on to W.W.
 Partial Class DialogEkarteMedTermCateMidAddEdit
     Private NotInheritable Class Resources
         Friend NotInheritable Class Res

@@ -1,3 +1,5 @@
+' DialogEkartePrescriptionAddEdit: the OK button (writes the entry to the prescription master's row) and the fee
+' number's name and price.
 Partial Public Class DialogEkartePrescriptionAddEdit
 
     ''' <summary>

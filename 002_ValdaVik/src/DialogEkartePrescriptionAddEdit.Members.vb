@@ -1,4 +1,5 @@
-' DialogEkartePrescriptionAddEdit: members its pieces use and none declares.
+' DialogEkartePrescriptionAddEdit: the members its pieces call: the designer container, the combo and list
+' helpers, the numbered messages, the string helpers and the column descriptions.
 ' Column names and texts are the hidden table W.ap; numbered messages are read from its store.
 Partial Public Class DialogEkartePrescriptionAddEdit
 

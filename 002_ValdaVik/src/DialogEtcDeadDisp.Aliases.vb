@@ -1,4 +1,5 @@
-' DialogEtcDeadDisp: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogEtcDeadDisp: the names its pieces use: CommonFunc is W.W, DbCommon the connection W.ad.W and the table
+' W.ad.MST_DEAD_LOST.
 Partial Class DialogEtcDeadDisp
 
 

@@ -1,4 +1,4 @@
-' DialogEtcEra: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogEtcEra: ModConst, the connection W.ad.W and the table W.ad.MST_GENERAL under the names its pieces use.
 Partial Class DialogEtcEra
 
 

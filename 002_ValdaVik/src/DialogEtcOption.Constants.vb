@@ -1,6 +1,5 @@
-' DialogEtcOption: names its pieces use and none declares: the option text's section, key and value words, the
-' folders it makes, the confirmation's title; the confirmation message (MST0301) is the hidden table W.ap, the
-' connection W.ad.W.
+' DialogEtcOption: the option text's section, key and value words, the folders it makes and the confirmation's
+' title; the confirmation message (MST0301) is the hidden table W.ap, the connection W.ad.W.
 Partial Class DialogEtcOption
 
     Private NotInheritable Class MsgOpMst

@@ -1,4 +1,4 @@
-' DialogGeneralPwLockMenu: names its pieces use and none declares: the MST_PW columns, lock codes and SQL pieces, the table name W.ad.MST_PW.
+' DialogGeneralPwLockMenu: the MST_PW columns, lock codes and SQL pieces its pieces use, the table name W.ad.MST_PW.
 Partial Class DialogGeneralPwLockMenu
     Friend Shared ReadOnly Property str_AdminPw() As String
         Get

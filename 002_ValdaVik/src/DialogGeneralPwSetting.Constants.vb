@@ -1,4 +1,5 @@
-' DialogGeneralPwSetting: names its pieces use and none declares: the messages, captions and MST_PW columns, connections W.ad.W, the key W.ad.CryptKey.
+' DialogGeneralPwSetting: the messages, captions and MST_PW columns its pieces use, the connection W.ad.W, the key
+' W.ad.CryptKey.
 Partial Class DialogGeneralPwSetting
     Friend Shared ReadOnly Property msg_ins() As String
         Get

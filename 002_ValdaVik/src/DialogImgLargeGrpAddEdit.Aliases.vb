@@ -1,4 +1,5 @@
-' DialogImgLargeGrpAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogImgLargeGrpAddEdit: the column names, captions and messages its pieces use (the hidden table W.ap) and
+' W.W's helpers (quaravel).
 Partial Class DialogImgLargeGrpAddEdit
 
     Private NotInheritable Class field

@@ -1,4 +1,4 @@
-' DialogImgSmallGrpAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogImgSmallGrpAddEdit: the column and table names, captions and messages its pieces use (the hidden table W.ap).
 Partial Class DialogImgSmallGrpAddEdit
 
     Private NotInheritable Class COL_NAME

@@ -1,4 +1,4 @@
-' DialogInputAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogInputAddEdit: the titles and texts its pieces use (basmsg, the hidden table W.ap) and W.W's helpers (WControl).
 Partial Class DialogInputAddEdit
 
     Private NotInheritable Class basmsg

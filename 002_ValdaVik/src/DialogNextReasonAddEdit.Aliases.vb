@@ -1,4 +1,4 @@
-' DialogNextReasonAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogNextReasonAddEdit: the texts its pieces use by their short names (the hidden table W.ap).
 Partial Class DialogNextReasonAddEdit
 
     Private Shared ReadOnly Property bs() As String

@@ -1,4 +1,4 @@
-' DialogPetBreedAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogPetBreedAddEdit: the captions, column names and SQL pieces its pieces use (the hidden table W.ap).
 Partial Class DialogPetBreedAddEdit
 
     Private NotInheritable Class Resources_dialogs

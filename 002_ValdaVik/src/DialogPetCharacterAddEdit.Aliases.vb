@@ -1,4 +1,4 @@
-' DialogPetCharacterAddEdit: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogPetCharacterAddEdit: the titles, button texts and column names its pieces use (the hidden table W.ap).
 Partial Class DialogPetCharacterAddEdit
 
 

@@ -1,3 +1,4 @@
+' DialogPortNoSetting: the name of the grid style that greys out the ports that cannot be used.
 Partial Public Class DialogPortNoSetting
 
     ' cs: グリッドのスタイル名

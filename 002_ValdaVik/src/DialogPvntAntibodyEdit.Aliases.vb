@@ -1,3 +1,4 @@
+' DialogPvntAntibodyEdit: the column names and texts its pieces use (the hidden table W.ap).
 Partial Public Class DialogPvntAntibodyEdit
 
     '文言 (W.ap)

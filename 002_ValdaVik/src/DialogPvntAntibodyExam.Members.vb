@@ -1,3 +1,5 @@
+' DialogPvntAntibodyExam: the members its pieces call: column names and messages (the hidden table W.ap), grid
+' styles and kinds, the lists' working tables, the fee lookup, value helpers and disposal.
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntAntibodyExam

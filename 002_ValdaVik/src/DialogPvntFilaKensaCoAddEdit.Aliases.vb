@@ -1,3 +1,4 @@
+' DialogPvntFilaKensaCoAddEdit: the texts and column names its pieces use (the hidden table W.ap).
 Partial Public Class DialogPvntFilaKensaCoAddEdit
 
     ''' <summary>

@@ -1,3 +1,5 @@
+' DialogPvntFilaMonth: the SQL, column names and texts it uses (the hidden table W.ap), the connection, and the month
+' check boxes' handler that shows the next month.
 Partial Public Class DialogPvntFilaMonth
 
     'SQL・列名・文言 (W.ap)

@@ -1,3 +1,5 @@
+' DialogPvntFilaria: the texts and grid columns its pieces use (the hidden table W.ap), the visit kinds, the
+' connection and the SQL that writes the heartworm list back (values as parameters).
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntFilaria

@@ -1,3 +1,4 @@
+' DialogPvntFilariaAddEdit: the fee number's handler and the step that writes the entry to the heartworm master.
 Partial Public Class DialogPvntFilariaAddEdit
 
     '*******************************************************************************

@@ -1,3 +1,5 @@
+' DialogPvntKyoken: the SQL, column names and texts it uses (the hidden table W.ap), the connection, W.W's helpers and
+' the SQL that writes the rabies list back (values as parameters).
 Imports System.Text
 
 Partial Public Class DialogPvntKyoken

@@ -1,3 +1,4 @@
+' DialogPvntKyokenCo: the connection and the table name (W.ad) under the names its pieces use.
 Partial Public Class DialogPvntKyokenCo
 
     ''' <summary>

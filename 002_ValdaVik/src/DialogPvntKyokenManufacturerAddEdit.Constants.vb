@@ -1,3 +1,4 @@
+' DialogPvntKyokenManufacturerAddEdit: its column names and captions.
 Partial Public Class DialogPvntKyokenManufacturerAddEdit
 
     '列名 (製品名の表 PvntKyoken_ProductName と同じ形)・文言

@@ -1,3 +1,4 @@
+' DialogPvntKyokenPostPoneAddEdit: the texts its pieces use (the hidden table W.ap).
 Partial Public Class DialogPvntKyokenPostPoneAddEdit
 
     ''' <summary>

@@ -1,3 +1,4 @@
+' DialogPvntKyokenProductName: the connection, the table prefix and the messages its pieces use.
 Partial Public Class DialogPvntKyokenProductName
 
     ''' <summary>

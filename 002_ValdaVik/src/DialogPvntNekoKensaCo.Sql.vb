@@ -1,3 +1,5 @@
+' DialogPvntNekoKensaCo: the SQL that writes the cat test list back (delete the rows gone, insert the added ones),
+' values as parameters.
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntNekoKensaCo

@@ -1,3 +1,4 @@
+' DialogPvntNekoKensaCoAddEdit: its captions and the MST_PVNT_PRT_NEKO_KENSA_CO columns.
 Partial Public Class DialogPvntNekoKensaCoAddEdit
 
     '文言

@@ -1,3 +1,5 @@
+' DialogPvntPrtAntibodyTestCo: the comment table, the connection W.ad.W and W.W's grid and notice helpers under the
+' names its pieces use.
 Partial Public Class DialogPvntPrtAntibodyTestCo
 
     ''' <summary>

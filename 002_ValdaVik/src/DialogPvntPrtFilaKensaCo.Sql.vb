@@ -1,3 +1,5 @@
+' DialogPvntPrtFilaKensaCo: the SQL that writes the heartworm test comments back (delete the rows gone, write back
+' the rest), values as parameters.
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntPrtFilaKensaCo

@@ -1,3 +1,6 @@
+' DialogPvntPrtStyle: the members its pieces call: InitializeComponent and the components, the print position
+' preview, the messages (the hidden table W.ap), the connection and tables, the MST_PRT_SETTING and MST_PRT_POS
+' columns and the UPDATE it builds.
 Partial Class DialogPvntPrtStyle
 
     ''' <summary>

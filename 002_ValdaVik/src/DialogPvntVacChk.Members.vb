@@ -1,3 +1,5 @@
+' DialogPvntVacChk: the column names, texts and table names it uses (the hidden table W.ap), the connection, the fee
+' number's handler and the OK step.
 Partial Public Class DialogPvntVacChk
 
     '列名・文言・テーブル名 (W.ap)

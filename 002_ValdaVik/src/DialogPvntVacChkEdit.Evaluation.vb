@@ -1,3 +1,4 @@
+' DialogPvntVacChkEdit: the colours of an evaluation.
 Partial Public Class DialogPvntVacChkEdit
 
     ''' <summary>

@@ -1,3 +1,5 @@
+' DialogPvntVaccine: its SQL pieces, MST_PVNT_VACCINE columns, grid columns and styles, messages and kinds, the
+' connection and the SQL that writes the vaccine list back (values as parameters).
 Imports System.Data.SqlClient
 Imports System.Text
 

@@ -1,3 +1,5 @@
+' DialogPvntVaccineAddEdit: the MST_PVNT_VACCINE columns, the interval choices and the captions it uses, the fee
+' number's handler and the step that writes the entry to the list.
 Partial Public Class DialogPvntVaccineAddEdit
 
     ''' <summary>

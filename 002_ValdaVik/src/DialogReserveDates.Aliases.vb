@@ -1,4 +1,4 @@
-' DialogReserveDates: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogReserveDates: the connection W.ad.W under the name its pieces use.
 Partial Class DialogReserveDates
 
     Private Shared ReadOnly Property MST_CONNECTION_STRING() As String

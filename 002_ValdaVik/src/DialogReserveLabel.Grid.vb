@@ -1,4 +1,4 @@
-' DialogReserveLabel: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' DialogReserveLabel: the clearing of the label grid's styles and the drawing of each label's colour.
 Partial Class DialogReserveLabel
 
 

@@ -1,3 +1,5 @@
+' DialogRewriteCleaning: the messages (the hidden table W.ap by key) and the application's name under the names its
+' pieces use.
 Partial Public Class DialogRewriteCleaning
 
     ''' <summary>メッセージ (文字列リソース W.ap をキーで引く)</summary>

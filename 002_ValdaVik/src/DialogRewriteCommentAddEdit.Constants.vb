@@ -1,3 +1,4 @@
+' DialogRewriteCommentAddEdit: the columns of the rewrite card comments.
 Partial Public Class DialogRewriteCommentAddEdit
 
     'コメントの列

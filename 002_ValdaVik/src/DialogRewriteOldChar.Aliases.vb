@@ -1,3 +1,4 @@
+' DialogRewriteOldChar: W.W's helpers and the hidden table W.ap under the names its pieces use.
 Partial Public Class DialogRewriteOldChar
 
     ''' <summary>共通処理 (W.W)</summary>

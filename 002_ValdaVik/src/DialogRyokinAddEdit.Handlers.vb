@@ -1,3 +1,4 @@
+' DialogRyokinAddEdit: the Load handler that joins the input boxes' events, and the second discount button.
 Partial Public Class DialogRyokinAddEdit
 
     ''' <summary>

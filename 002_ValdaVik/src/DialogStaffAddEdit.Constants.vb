@@ -1,4 +1,4 @@
-' DialogStaffAddEdit: names its pieces use and none declares: the MST_STAFF columns it writes (as FormVetStaff's ripSRC names them).
+' DialogStaffAddEdit: the MST_STAFF columns it writes (as FormVetStaff's ripSRC names them).
 Partial Class DialogStaffAddEdit
 
     Private NotInheritable Class 職員マスタ

@@ -1,4 +1,5 @@
-' FormCalendarEra: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormCalendarEra: the captions and names its pieces use (the hidden table W.ap) and its result under the names its
+' callers read.
 Partial Class FormCalendarEra
 
     Private NotInheritable Class ResStrings

@@ -1,4 +1,5 @@
-' FormCashDrawer: names its pieces use and none declares. Strings are the hidden table W.ap; connection, tables and registry names W.ad.
+' FormCashDrawer: the names its pieces use: the connection, tables and registry names (W.ad), the field names,
+' codes, messages and flags (the hidden table W.ap).
 Partial Class FormCashDrawer
     Private NotInheritable Class DB
         Friend Shared ReadOnly Property ConnectionString() As String

@@ -1,4 +1,5 @@
-' FormClinicData: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormClinicData: the members its pieces call: the texts and messages (the hidden table W.ap), the connection, the
+' shared tables, the queries and the home image.
 Partial Class FormClinicData
 
     Private NotInheritable Class Letters

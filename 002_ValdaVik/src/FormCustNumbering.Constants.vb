@@ -1,4 +1,5 @@
-' FormCustNumbering: names its pieces use and none declares: the MST_GENERAL columns of the customer numbering setting, connections W.ad.W.
+' FormCustNumbering: the MST_GENERAL columns of the customer numbering setting, the connection W.ad.W and W.W's
+' messages under the names its pieces use.
 Partial Class FormCustNumbering
 
 

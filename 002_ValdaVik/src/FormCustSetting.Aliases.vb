@@ -1,4 +1,4 @@
-' FormCustSetting: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormCustSetting: the setting names its pieces use (the hidden table W.ap).
 Partial Class FormCustSetting
 
     Private NotInheritable Class SI

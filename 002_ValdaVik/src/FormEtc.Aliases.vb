@@ -1,4 +1,4 @@
-' FormEtc: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormEtc: W.W's master reload and the table W.ad.MST_DEAD_LOST under the names its pieces use.
 Partial Class FormEtc
 
 

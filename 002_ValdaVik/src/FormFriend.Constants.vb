@@ -1,3 +1,5 @@
+' FormFriend: the TBL_FRIEND columns, the SQL, the CSV output's texts, the report's names, the connection and the
+' messages it uses.
 Partial Public Class FormFriend
 
 #Region "定数"

@@ -1,4 +1,4 @@
-' FormGeneralPw: names its pieces use and none declares: the MST_PW query and the messages, the connection W.ad.W, the key W.ad.CryptKey.
+' FormGeneralPw: the MST_PW query and the messages its pieces use, the connection W.ad.W, the key W.ad.CryptKey.
 Partial Class FormGeneralPw
     Friend Shared ReadOnly Property SQL_SELECT() As String
         Get

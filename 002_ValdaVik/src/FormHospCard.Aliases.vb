@@ -1,3 +1,5 @@
+' FormHospCard: the hidden table W.ap, the message keys, the connection, tables, report folders and W.W's helpers
+' under the names its pieces use.
 Partial Public Class FormHospCard
 
     ' WordConstHospCard: 文字列リソース (W.ap) の別名

@@ -1,3 +1,5 @@
+' FormHospCard: the members its pieces call: fonts and image types, the card designs and images, the defaults,
+' the messages and the preview's sizes.
 Imports System.Data.SqlClient
 Imports System.Drawing.Text
 

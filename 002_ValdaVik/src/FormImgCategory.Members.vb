@@ -1,4 +1,5 @@
-' FormImgCategory: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormImgCategory: the members its pieces call: the texts and column names (the hidden table W.ap), the shared
+' tables, the queries, the saving and the grids' set-up.
 Partial Class FormImgCategory
 
     Private NotInheritable Class BaseInfo

@@ -1,4 +1,5 @@
-' FormInput: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormInput: the messages, SQL and column names its pieces use (the hidden table W.ap), W.W's helpers, the connection
+' W.ad.W and the table W.ad.MST_INPUT.
 Partial Class FormInput
 
     Private Shared ReadOnly Property MSG_ADD_NOTICE() As String

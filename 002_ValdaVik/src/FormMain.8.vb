@@ -44,9 +44,8 @@ Partial Public Class FormMain
 
 #Region " テーブルメンテナンス "
 
-    ' TableMainte_Basic runs these six steps on the shared command. No body or text for them is
-    ' in the first commit, so each leaves the tables as they are. The second one is named
-    ' TableMainte_w: a member w would hide the namespace W that FormMain.2.vb names.
+    ' TableMainte_Basic runs these six steps on the shared command; each leaves the tables as they are.
+    ' The second one is named TableMainte_w: a member w would hide the namespace W that FormMain.2.vb names.
     Private Sub M(ByVal cm As SqlClient.SqlCommand)
     End Sub
 

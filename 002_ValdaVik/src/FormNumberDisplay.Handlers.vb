@@ -1,3 +1,4 @@
+' FormNumberDisplay: the friend list button and the port number buttons.
 Partial Public Class FormNumberDisplay
 
     ''' <summary>

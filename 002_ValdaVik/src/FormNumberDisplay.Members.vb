@@ -1,3 +1,4 @@
+' FormNumberDisplay: the release of COM objects its closing calls (the screen holds none).
 Partial Public Class FormNumberDisplay
 
     ''' <summary>

@@ -1,4 +1,4 @@
-' FormPetCommon: names its pieces use and none declares: the SQL pieces, column names and messages of the three pet masters, connections W.ad.W.
+' FormPetCommon: the SQL pieces, column names and messages of the three pet masters, the connection W.ad.W.
 Partial Class FormPetCommon
 
     Private NotInheritable Class Common

@@ -1,4 +1,6 @@
-' FormPetKind: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormPetKind: the members its pieces call: the texts and column names (the hidden table W.ap), the connection, the
+' queries, value helpers, the shared tables and the grids' display; FormPetKindExtensions, the value helpers its
+' pieces call as extensions.
 Partial Class FormPetKind
 
     Private NotInheritable Class MessageTitle

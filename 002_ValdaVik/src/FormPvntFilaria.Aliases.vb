@@ -1,3 +1,4 @@
+' FormPvntFilaria: the notice texts its pieces use (the hidden table W.ap).
 Partial Public Class FormPvntFilaria
 
     ''' <summary>

@@ -1,3 +1,5 @@
+' FormPvntNomi: the SQL that writes the flea and tick items back (delete the items gone, write back the rest),
+' values as parameters.
 Imports System.Data.SqlClient
 Imports System.Globalization
 Imports System.Text

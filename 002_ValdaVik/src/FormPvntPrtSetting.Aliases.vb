@@ -1,3 +1,5 @@
+' FormPvntPrtSetting: W.W's notices and master reload and the print setting tables (W.ad) under the names its pieces
+' use.
 Partial Public Class FormPvntPrtSetting
 
     ''' <summary>

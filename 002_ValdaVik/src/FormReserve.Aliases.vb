@@ -1,4 +1,4 @@
-' FormReserve: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormReserve: the notices its pieces use (the hidden table W.ap).
 Partial Class FormReserve
 
 

@@ -1,3 +1,5 @@
+' FormRewriteCard: the SQL, data, registry names, messages, print type names and flags its pieces use (the hidden
+' table W.ap), the connection and the tables (W.ad).
 Partial Public Class FormRewriteCard
 
     ' sqls: 文字列リソース (W.ap) の別名

@@ -1,3 +1,5 @@
+' FormRewriteCard: the members its pieces call: the card reader/writer, the connection, the print and writer types,
+' the print text's separators, the customer display type, colours, messages, the port list and the comment list.
 Imports System.Text
 
 Partial Public Class FormRewriteCard

@@ -1,3 +1,4 @@
+' FormRyokin: the temporary save button (writes the fees being edited to the temporary table).
 Partial Public Class FormRyokin
 
     ''' <summary>

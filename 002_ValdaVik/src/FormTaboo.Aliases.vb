@@ -1,4 +1,4 @@
-' FormTaboo: names its pieces use and none declares. Strings are the hidden table W.ap, connections W.ad.W.
+' FormTaboo: the messages, column names and separators its pieces use (the hidden table W.ap).
 Partial Class FormTaboo
 
     Private Shared ReadOnly Property Msg_Confirm() As String

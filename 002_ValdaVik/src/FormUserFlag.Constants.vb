@@ -1,4 +1,4 @@
-' FormUserFlag: names its pieces use and none declares: the SQL pieces and column names of MST_USER_FLAG and the messages, connections W.ad.W.
+' FormUserFlag: the SQL pieces and column names of MST_USER_FLAG and the messages, the connection W.ad.W.
 Partial Class FormUserFlag
 
     Private NotInheritable Class ResFormUserFlagCommon

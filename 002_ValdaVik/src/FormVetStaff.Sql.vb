@@ -1,4 +1,5 @@
-' FormVetStaff: names its pieces use and none declares: the column names of MST_VET/MST_STAFF (ripSRC) and the SQL pieces (ripSQL).
+' FormVetStaff: the column names of MST_VET/MST_STAFF (ripSRC), the SQL pieces (ripSQL) and the SQL that writes the
+' vet and staff lists back, values as parameters.
 Partial Class FormVetStaff
 
     Private NotInheritable Class ripSRC

@@ -1,3 +1,4 @@
+' frmReWriteABS: the screen's states and the fixed print text used when debugging.
 Partial Public Class frmReWriteABS
 
     '画面の状態

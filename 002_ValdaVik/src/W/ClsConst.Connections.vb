@@ -1,3 +1,4 @@
+' ClsConst: the main connection string (CONN_STR_1) under the name ConnectionString.
 Namespace Global.W
 Partial Friend Class ClsConst
 

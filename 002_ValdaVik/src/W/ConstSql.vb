@@ -1,4 +1,4 @@
-' ConstSql: SQL fragments of DialogSpecEtcCreditCard (readable names, values written from the callers)
+' ConstSql: the SQL fragments of DialogSpecEtcCreditCard under their readable names
 
 Friend NotInheritable Class ConstSql
     Friend Shared ReadOnly Property SELECT_TABLE As String
