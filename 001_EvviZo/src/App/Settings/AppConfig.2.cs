@@ -7,6 +7,12 @@ namespace App.Settings
     // The rest of AppConfig (w.ac): names the code reads that AppConfig.cs does not hold.
     internal partial class AppConfig
     {
+        // An explicit type initializer: the constants are read where the code first reads one, as on .NET Framework,
+        // not when a method that names them starts.
+        static AppConfig()
+        {
+        }
+
         [DllImport("Peaks.Link64.dll", EntryPoint = "getStr3", CallingConvention = CallingConvention.StdCall)]
         private static extern int a(StringBuilder buffer, StringBuilder source, int length, int mode);
 
