@@ -169,17 +169,29 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(2, Reflect.Get(screen, "kuy"));
 		}
 
-		// Insurance setting (the insurer of the plan code), a new sheet (its insurance data) and back to the spec
-		// list (the spec let go): each reads a table w.ac names.
+		// Insurance setting (the insurer of the plan code) and a new sheet (its insurance data): each reads a table
+		// w.ac names.
 		[Theory]
 		[InlineData("_btn_ins_setting")]
 		[InlineData("_btn_add_spec")]
-		[InlineData("_btn_back")]
 		public void ButtonStopsAtTheTables(string button)
 		{
 			FormAccount screen = Open().childFormAccount;
 			Exception stop = Assert.ThrowsAny<Exception>(() => Press(screen, button));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+
+		// 戻る: back to the spec list, which reads today's lists from w.ac's tables and tells that stop itself.
+		[Fact]
+		public void BackOpensTheSpecList()
+		{
+			MDIParentStart main = Open();
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Press(main.childFormAccount, "_btn_back");
+				Assert.Contains(closer.Seen, f => f.GetType().Name == "MessageBoxForm");
+			}
+			Assert.Equal(Reflect.Mode("MODE_SPECLIST"), main.mode_prev);
 		}
 	}
 }

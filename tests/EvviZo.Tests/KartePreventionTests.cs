@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Linq;
-using System.Threading;
 using System.Windows.Forms;
 using EvviZo;
 using Xunit;
@@ -11,9 +10,7 @@ namespace EvviZo.Tests.Jobs
 	// The e-karte's prevention kinds (vaccine, filaria, flea, rabies), its exams and the certificates,
 	// opened as the program opens the karte of a pet. A new entry makes sure the chosen day has its
 	// consult, whose connection comes from w.ac (blocked): the karte shows that stop as its own
-	// message and opens no entry dialog. Where a method names a w.ac table itself, the stop comes as
-	// the method is entered, before its own error handling, and reaches the application's thread
-	// exception handler as a close event's exception does.
+	// message and opens no entry dialog.
 	public class KartePreventionTests
 	{
 		private const string WacStop = "The type initializer for 'App.Settings.AppConfig' threw an exception.";
@@ -49,42 +46,30 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Click(calendar, "btn_ok_Click");
 		}
 
-		// Runs the user's step; returns the message boxes' texts and the exceptions that reached the
-		// application's thread exception handler.
-		private static List<string> Run(Action step, List<Exception> stops)
+		// Runs the user's step; returns the message boxes' texts.
+		private static List<string> Run(Action step)
 		{
-			ThreadExceptionEventHandler handler = (s, e) => stops.Add(e.Exception);
-			Application.ThreadException += handler;
-			try
+			using (ModalCloser closer = new ModalCloser())
 			{
-				using (ModalCloser closer = new ModalCloser())
-				{
-					step();
-					return closer.Seen.Select(f => Convert.ToString(Reflect.Get(f, "msgbox_text"))).ToList();
-				}
-			}
-			finally
-			{
-				Application.ThreadException -= handler;
+				step();
+				return closer.Seen.Select(f => Convert.ToString(Reflect.Get(f, "msgbox_text"))).ToList();
 			}
 		}
 
-		// 新規 → 今日. The vaccine's choice handler names the vaccine kinds from w.ac.
+		// 新規 → 今日: today goes to the consult check.
 		[Fact]
-		public void VaccineNewForTodayStopsAtTheVaccineKinds()
+		public void VaccineNewForTodayStopsAtTheConsultDay()
 		{
 			FormConsultHistory karte = OpenKarte();
 			DropDownSelectDataNonePvnt choice = Press<DropDownSelectDataNonePvnt>(karte, "vaNewDropDownButton_MouseClick", "vaNewDropDownButton");
-			List<Exception> stops = new List<Exception>();
 			List<string> messages = Run(() =>
 			{
 				Reflect.Click(choice, "lbl_today_Click");
 				choice.Close();
-			}, stops);
+			});
 
 			Assert.True(choice.is_today);
-			Assert.Empty(messages);
-			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.Equal(new[] { WacStop }, messages);
 		}
 
 		// 新規 → 日付指定: the calendar opens, and the picked day goes to the consult check.
@@ -95,10 +80,8 @@ namespace EvviZo.Tests.Jobs
 			DropDownSelectDataNonePvnt choice = Press<DropDownSelectDataNonePvnt>(karte, "fiDropDownButton_MouseClick", "fiDropDownButton");
 			Reflect.Click(choice, "lbl_setday_Click");
 			FormSelectConsultDay calendar = Opened<FormSelectConsultDay>(choice.Close);
-			List<Exception> stops = new List<Exception>();
 
-			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10"), stops));
-			Assert.Empty(stops);
+			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		[Fact]
@@ -106,23 +89,19 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormConsultHistory karte = OpenKarte();
 			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, "nomiDropDownButton_MouseClick", "nomiDropDownButton");
-			List<Exception> stops = new List<Exception>();
 
-			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10"), stops));
-			Assert.Empty(stops);
+			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		// The rabies entry first looks whether the day's consult lists a rabies record; that look-up
-		// names the consult table from w.ac.
+		// tells its stop as its own message, then the consult check does.
 		[Fact]
 		public void RabiesNewOnAChosenDayStopsAtTheDaysRecord()
 		{
 			FormConsultHistory karte = OpenKarte();
 			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, "kyDropDownButton_MouseClick", "kyDropDownButton");
-			List<Exception> stops = new List<Exception>();
 
-			Assert.Empty(Run(() => PickDay(calendar, "2027/02/10"), stops));
-			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.Equal(new[] { WacStop, WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		// A new exam's calendar carries the exam's key to the exam dialogs' opener.
@@ -135,22 +114,20 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormConsultHistory karte = OpenKarte();
 			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, handler, button);
-			List<Exception> stops = new List<Exception>();
 
 			Assert.Equal(exam, calendar.Tag);
-			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10"), stops));
-			Assert.Empty(stops);
+			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
-		// The e-karte's add lists: the chosen kind goes to the consult day the karte shows. Vaccine and
-		// the itemised exam go straight to the day's consult (own message); flea and the cat exam first
-		// look for the day's record, which names the consult table from w.ac.
+		// The e-karte's add lists: the chosen kind goes to the consult day the karte shows, whose consult
+		// tells its stop as its own message. Flea and the cat exam first look for the day's record, which
+		// tells its own message before.
 		[Theory]
-		[InlineData("ekarteYobouAddDropDownButton_Click", "ekarteYobouComboBox", 0, true)]
-		[InlineData("ekarteYobouAddDropDownButton_Click", "ekarteYobouComboBox", 2, false)]
-		[InlineData("ekarteKensaAddDropDownButton_Click", "ekarteKensaComboBox", 0, true)]
-		[InlineData("ekarteKensaAddDropDownButton_Click", "ekarteKensaComboBox", 2, false)]
-		public void EkarteAddStopsAtTheShownDay(string add, string list, int kind, bool ownMessage)
+		[InlineData("ekarteYobouAddDropDownButton_Click", "ekarteYobouComboBox", 0, 1)]
+		[InlineData("ekarteYobouAddDropDownButton_Click", "ekarteYobouComboBox", 2, 2)]
+		[InlineData("ekarteKensaAddDropDownButton_Click", "ekarteKensaComboBox", 0, 1)]
+		[InlineData("ekarteKensaAddDropDownButton_Click", "ekarteKensaComboBox", 2, 2)]
+		public void EkarteAddStopsAtTheShownDay(string add, string list, int kind, int messages)
 		{
 			FormConsultHistory karte = OpenKarte();
 			((Label)Reflect.Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";
@@ -158,16 +135,8 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Click(karte, add);
 			kinds.SelectedIndex = kind;
 			kinds.DroppedDown = false;
-			List<Exception> stops = new List<Exception>();
-			if (ownMessage)
-			{
-				Assert.Equal(new[] { WacStop }, Run(() => Reflect.Click(karte, list + "_SelectionChangeCommitted"), stops));
-			}
-			else
-			{
-				Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Click(karte, list + "_SelectionChangeCommitted"));
-				Assert.IsType<TypeInitializationException>(stop.InnerException);
-			}
+
+			Assert.Equal(Enumerable.Repeat(WacStop, messages), Run(() => Reflect.Click(karte, list + "_SelectionChangeCommitted")));
 		}
 
 		// Each certificate print asks for the licence first; refused, no print setting opens.

@@ -59,9 +59,11 @@ namespace EvviZo.Tests.Jobs
 				((Button)Reflect.Get(soap, "btn_add")).PerformClick();
 			}, out List<Form> seen);
 
-			// Its phrases and medicines are read from the settings class (w.ac) as it loads; the SOAP
-			// table and connection are there too: the entry says it could not save and is not saved.
-			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			// Its phrases and medicines are read from the settings class (w.ac) as it loads: the medicines
+			// tell that stop, and their efficacy list, sorted by a hidden column name, stops the load. The SOAP
+			// table and connection are in w.ac too: the entry says it could not save and is not saved.
+			Assert.Contains(seen, f => f.GetType().Name == "MessageBoxForm" && f.Text == "");
+			Assert.IsType<IndexOutOfRangeException>(Assert.Single(stops));
 			Assert.Contains(seen, f => f.Text == "SOAP");
 			Assert.NotEqual(DialogResult.OK, soap.DialogResult);
 			Assert.False(soap.isEdited);
@@ -83,18 +85,14 @@ namespace EvviZo.Tests.Jobs
 			MDIParentStart main;
 			FormConsultHistory karte = OpenKarte(out main);
 			MethodInfo open = typeof(FormConsultHistory).GetMethod("a", Reflect.Any, null, new[] { typeof(int), typeof(int), typeof(string) }, null);
-			bool added = true;
-			List<Exception> stops = Stops(() =>
+			bool added;
+			using (ModalCloser closer = new ModalCloser())
 			{
-				using (ModalCloser closer = new ModalCloser())
-				{
-					added = (bool)open.Invoke(karte, new object[] { 7, 3, "2026/08/01" });
-					Assert.Contains(closer.Seen, f => f is DialogEkarteSchemaAddEdit);
-				}
-			});
-
-			// The pet's schemas are read from the settings class (w.ac) as the dialog loads.
-			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+				added = (bool)open.Invoke(karte, new object[] { 7, 3, "2026/08/01" });
+				// The pet's schemas are read from the settings class (w.ac) as the dialog loads; it tells that stop.
+				Assert.Contains(closer.Seen, f => f is DialogEkarteSchemaAddEdit);
+				Assert.Contains(closer.Seen, f => f.GetType().Name == "MessageBoxForm");
+			}
 			Assert.False(added);
 		}
 

@@ -1,9 +1,6 @@
 using System;
 using System.Collections;
-using System.Collections.Generic;
 using System.Data;
-using System.Linq;
-using System.Threading;
 using System.Windows.Forms;
 using EvviZo;
 using Xunit;
@@ -48,45 +45,43 @@ namespace EvviZo.Tests.Jobs
 			return RowButton(screen, epark ? "m_oHostedButtonControlListVisitorListEpark" : "m_oHostedButtonControlListVisitorList", index);
 		}
 
-		// What the screens' handlers leave to the message loop (the program's exception dialog; under Mono
-		// without a handler the program would end).
-		private static List<Exception> LoopErrors(Action run)
-		{
-			List<Exception> errors = new List<Exception>();
-			ThreadExceptionEventHandler handler = (s, e) => errors.Add(e.Exception);
-			Application.ThreadException += handler;
-			try
-			{
-				run();
-			}
-			finally
-			{
-				Application.ThreadException -= handler;
-			}
-			return errors;
-		}
-
-		// 受付＋ opens the entry of visitors, which reads today's reservations from w.ac's table (its Load); past
-		// that, its 新規 (customer and pet) and ペット (pets of a registered customer) register through the
-		// reception screen, whose registrations read w.ac's tables.
+		// 受付＋ opens the entry of visitors; its 新規 (customer and pet) and ペット (pets of a registered customer)
+		// open the entry of the customer and pets. A new customer entered goes to the registration, which reads
+		// w.ac's tables; the pets of a customer need a customer found by number first.
 		[Theory]
-		[InlineData("btn_cust_pet_Click")]
-		[InlineData("btn_pet_Click")]
-		public void ReceptionPlusRegistersCustomersAndPets(string choice)
+		[InlineData("btn_cust_pet_Click", true)]
+		[InlineData("btn_pet_Click", false)]
+		public void ReceptionPlusRegistersCustomersAndPets(string choice, bool newCustomer)
 		{
 			FormReceptionEpark screen = Screen();
 			Button plus = VisitorButton(screen, false, 1);
-			Exception stop = null;
-			List<Exception> errors;
+			bool refused = false;
+			Exception stop;
 			using (ModalCloser closer = new ModalCloser())
 			{
-				closer.OnSeen = f => { if (f is DialogVisitorAdd) Reflect.Click(f, choice); };
-				errors = LoopErrors(() => stop = Record.Exception(() => Reflect.Call(screen, "btn_reception_plus_Click", plus, EventArgs.Empty)));
+				closer.OnSeen = f =>
+				{
+					if (f is DialogVisitorAdd) Reflect.Click(f, choice);
+					if (!(f is DialogVisitorAddCustPet)) return;
+					((TextBox)Reflect.Get(f, "tbx_customer_no")).Text = "1001";
+					((TextBox)Reflect.Get(f, "tbx_custname_family")).Text = "山田";
+					((TextBox)Reflect.Get(f, "tbx_pet1")).Text = "ポチ";
+					Reflect.Click(f, "btn_ok_Click");
+					refused = ((Label)Reflect.Get(f, "lbl_warn_cust_no_notexist")).Visible;
+				};
+				stop = Record.Exception(() => Reflect.Call(screen, "btn_reception_plus_Click", plus, EventArgs.Empty));
 				Assert.Contains(closer.Seen, f => f is DialogVisitorAdd);
 			}
 			Assert.Equal("受付＋", plus.Text);
-			Assert.IsType<TypeInitializationException>(Assert.Single(errors));
-			Assert.IsType<TypeInitializationException>(stop.InnerException);
+			Assert.Equal(!newCustomer, refused);
+			if (newCustomer)
+			{
+				Assert.IsType<TypeInitializationException>(stop.InnerException);
+			}
+			else
+			{
+				Assert.Null(stop);
+			}
 		}
 
 		// The entry of a new customer and pets, as the reception screen and the calling history open it: OK hands
@@ -127,8 +122,8 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}
 
-		// A visitor's button (plain and EPARK list) opens the visitor's actions (診察, 入院, 状態変更 …); the menu's
-		// own colours come from w.ac.
+		// A visitor's button (plain and EPARK list) opens the visitor's actions (診察, 入院, 状態変更 …) that a
+		// waiting visitor allows; the menu's own colours come from w.ac, whose stop its painting passes over.
 		[Theory]
 		[InlineData(false, "btn_visitor_action_Click")]
 		[InlineData(true, "btn_visitor_action_Epark_Click")]
@@ -136,17 +131,23 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormReceptionEpark screen = Screen();
 			Button row = VisitorButton(screen, epark, 0);
-			List<Exception> errors;
+			bool consult = false, backToWaiting = true;
 			using (ModalCloser closer = new ModalCloser())
 			{
-				errors = LoopErrors(() => Reflect.Call(screen, handler, row, EventArgs.Empty));
+				closer.OnSeen = f =>
+				{
+					consult = ((Control)Reflect.Get(f, "pnl_consult")).Visible;
+					backToWaiting = ((Control)Reflect.Get(f, "btn_chg_waiting")).Visible;
+				};
+				Reflect.Call(screen, handler, row, EventArgs.Empty);
+				Assert.IsType<DialogVisitorActionButton>(Assert.Single(closer.Seen));
 			}
-			Exception stop = Assert.IsType<TypeInitializationException>(errors.First());
-			Assert.Contains("DialogVisitorActionButton", stop.StackTrace);
+			Assert.True(consult);
+			Assert.False(backToWaiting);
 		}
 
 		// A stay's button opens the stay's actions for what the stay allows: whether the pet came today is read
-		// from w.ac's table.
+		// from w.ac's table; that look-up failing counts as not come, so the visit is offered.
 		[Fact]
 		public void StayButtonReadsTheStay()
 		{
@@ -156,9 +157,14 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Set(screen, "m_vTblHospListFilter", stays);
 			Reflect.Call(screen, "DispHospList_Sub");
 			Button row = RowButton(screen, "m_oHostedButtonControlListHospList", 0);
-
-			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(screen, "btn_hosp_action_Click", row, EventArgs.Empty));
-			Assert.IsType<TypeInitializationException>(stop.InnerException);
+			bool visit = false;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => visit = ((Button)Reflect.Get(f, "btn_visit")).Enabled;
+				Reflect.Call(screen, "btn_hosp_action_Click", row, EventArgs.Empty);
+				Assert.IsType<DialogHospActionButton>(Assert.Single(closer.Seen));
+			}
+			Assert.True(visit);
 		}
 
 		// The customer screen's 入院 registers the shown pet's stay (pet hotel) on the reception screen, which

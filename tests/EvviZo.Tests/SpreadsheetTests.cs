@@ -76,18 +76,18 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// ファイル出力 opens the closing check, whose check of today's sales stops at their table name (w.ac);
-		// cancelled, nothing is written.
+		// ファイル出力 opens the closing check, whose check of today's sales stops at their table name (w.ac) and
+		// says so in its own message; cancelled, nothing is written.
 		[Fact]
 		public void FileOutputOpensTheClosingCheck()
 		{
 			FormSpreadsheet sheet = Open();
-			using (Press press = new Press())
 			using (ModalCloser closer = new ModalCloser())
 			{
 				Press.Click(sheet.btn_output_file);
-				Assert.IsType<DialogPck7Closing>(Assert.Single(closer.Seen));
-				Assert.IsType<TypeInitializationException>(Assert.Single(press.InLoop));
+				Assert.Equal(2, closer.Seen.Count);
+				Assert.IsType<DialogPck7Closing>(closer.Seen[0]);
+				Assert.Equal("締め処理", closer.Seen[1].Text);
 			}
 		}
 
