@@ -66,7 +66,39 @@ namespace EvviZo
 			}
 			try
 			{
-				returnValue = WriteSoap();
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					SqlCommand command = connection.CreateCommand();
+					if (_soapId == -1)
+					{
+						command.CommandText = "INSERT INTO " + global::w.ac.TBL_SOAP
+							+ " (history_id, pet_id, subjective, objective, assessment, plan, bw, bt, p_rate, r_rate, doctor_name, upd_date)"
+							+ " VALUES (@history_id, @pet_id, @subjective, @objective, @assessment, @plan, @bw, @bt, @p_rate, @r_rate, @doctor_name, @upd_date);"
+							+ " SELECT SCOPE_IDENTITY()";
+					}
+					else
+					{
+						command.CommandText = "UPDATE " + global::w.ac.TBL_SOAP
+							+ " SET subjective = @subjective, objective = @objective, assessment = @assessment, plan = @plan, bw = @bw, bt = @bt,"
+							+ " p_rate = @p_rate, r_rate = @r_rate, doctor_name = @doctor_name, upd_date = @upd_date WHERE soap_id = @soap_id;"
+							+ " SELECT @soap_id";
+						command.Parameters.AddWithValue("@soap_id", _soapId);
+					}
+					command.Parameters.AddWithValue("@history_id", _historyId);
+					command.Parameters.AddWithValue("@pet_id", _patientId);
+					command.Parameters.AddWithValue("@subjective", tbx_subjective.Text);
+					command.Parameters.AddWithValue("@objective", tbx_objective.Text);
+					command.Parameters.AddWithValue("@assessment", tbx_assessment.Text);
+					command.Parameters.AddWithValue("@plan", tbx_plan.Text);
+					command.Parameters.AddWithValue("@bw", VitalValue(tbx_bw));
+					command.Parameters.AddWithValue("@bt", VitalValue(tbx_bt));
+					command.Parameters.AddWithValue("@p_rate", VitalValue(tbx_p_rate));
+					command.Parameters.AddWithValue("@r_rate", VitalValue(tbx_r_rate));
+					command.Parameters.AddWithValue("@doctor_name", cbbx_doctor_name.Text);
+					command.Parameters.AddWithValue("@upd_date", DateTime.Now);
+					returnValue = Conversions.ToInteger(command.ExecuteScalar());
+				}
 			}
 			catch (Exception ex)
 			{
@@ -75,44 +107,6 @@ namespace EvviZo
 			}
 			isEdited = true;
 			DialogResult = DialogResult.OK;
-		}
-
-		// Writes the SOAP row and gives its id.
-		private int WriteSoap()
-		{
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
-			{
-				connection.Open();
-				SqlCommand command = connection.CreateCommand();
-				if (_soapId == -1)
-				{
-					command.CommandText = "INSERT INTO " + global::w.ac.TBL_SOAP
-						+ " (history_id, pet_id, subjective, objective, assessment, plan, bw, bt, p_rate, r_rate, doctor_name, upd_date)"
-						+ " VALUES (@history_id, @pet_id, @subjective, @objective, @assessment, @plan, @bw, @bt, @p_rate, @r_rate, @doctor_name, @upd_date);"
-						+ " SELECT SCOPE_IDENTITY()";
-				}
-				else
-				{
-					command.CommandText = "UPDATE " + global::w.ac.TBL_SOAP
-						+ " SET subjective = @subjective, objective = @objective, assessment = @assessment, plan = @plan, bw = @bw, bt = @bt,"
-						+ " p_rate = @p_rate, r_rate = @r_rate, doctor_name = @doctor_name, upd_date = @upd_date WHERE soap_id = @soap_id;"
-						+ " SELECT @soap_id";
-					command.Parameters.AddWithValue("@soap_id", _soapId);
-				}
-				command.Parameters.AddWithValue("@history_id", _historyId);
-				command.Parameters.AddWithValue("@pet_id", _patientId);
-				command.Parameters.AddWithValue("@subjective", tbx_subjective.Text);
-				command.Parameters.AddWithValue("@objective", tbx_objective.Text);
-				command.Parameters.AddWithValue("@assessment", tbx_assessment.Text);
-				command.Parameters.AddWithValue("@plan", tbx_plan.Text);
-				command.Parameters.AddWithValue("@bw", VitalValue(tbx_bw));
-				command.Parameters.AddWithValue("@bt", VitalValue(tbx_bt));
-				command.Parameters.AddWithValue("@p_rate", VitalValue(tbx_p_rate));
-				command.Parameters.AddWithValue("@r_rate", VitalValue(tbx_r_rate));
-				command.Parameters.AddWithValue("@doctor_name", cbbx_doctor_name.Text);
-				command.Parameters.AddWithValue("@upd_date", DateTime.Now);
-				return Conversions.ToInteger(command.ExecuteScalar());
-			}
 		}
 
 		// A vital sign box's number, or no value when it is empty or not a number.

@@ -37,8 +37,9 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection connection = OpenKarteConnection())
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
 				{
+					connection.Open();
 					GetHistoryId(date, connection.CreateCommand());
 				}
 			}
@@ -99,26 +100,6 @@ namespace EvviZo
 		private string AttachmentFolder(ConsultTypeEnum kind)
 		{
 			return kind == ConsultTypeEnum.Movie ? global::w.ag.GetMoviePath() : ImageFolder;
-		}
-
-		// An open connection to the karte's database.
-		private static SqlConnection OpenKarteConnection()
-		{
-			SqlConnection connection = new SqlConnection(global::w.ac.Q);
-			connection.Open();
-			return connection;
-		}
-
-		// Deletes the treatment and prescription rows of a consult.
-		private static void DeleteConsultTreatment(object historyId)
-		{
-			using (SqlConnection connection = OpenKarteConnection())
-			{
-				SqlCommand command = connection.CreateCommand();
-				command.CommandText = "DELETE FROM " + global::w.ac.TBL_TREAT + " WHERE " + (string)global::g.kk.ahax() + " = @history_id";
-				command.Parameters.AddWithValue("@history_id", historyId);
-				command.ExecuteNonQuery();
-			}
 		}
 
 		// Shows the pet's specs in the spec choice, which is open only for choosing one spec.

@@ -250,7 +250,14 @@ namespace EvviZo
 			string date = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]);
 			try
 			{
-				DeleteConsultTreatment(row[(string)global::g.kk.ahax()]);
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					command.CommandText = "DELETE FROM " + global::w.ac.TBL_TREAT + " WHERE " + (string)global::g.kk.ahax() + " = @history_id";
+					command.Parameters.AddWithValue("@history_id", row[(string)global::g.kk.ahax()]);
+					command.ExecuteNonQuery();
+				}
 			}
 			catch (Exception ex)
 			{
