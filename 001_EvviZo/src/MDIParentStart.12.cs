@@ -223,43 +223,52 @@ namespace EvviZo
 		private void MDIParentStart_Load(object sender, EventArgs e)
 		{
 			_commandArgs = Environment.GetCommandLineArgs();
-			// The connection strings come from the Peaks connection call (the server named by the program's setting).
-			AppConst.DatabaseServer = Conversions.ToString(global::g.kk.yex());
 			try
 			{
-				_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
+				// The connection strings come from the Peaks connection call (the server named by the program's setting).
+				AppConst.DatabaseServer = Conversions.ToString(global::g.kk.yex());
+				try
+				{
+					_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
+				}
+				catch (Exception)
+				{
+					// Without the setting the screen keeps its designed size.
+				}
+				_isServer = IsServer;
+				_productKind = global::w.e.xet();
+				SetSplashProgress(1);
+				GetOtherVersionSetting();
+				CheckOsSetting();
+				SetSplashProgress(2);
+				CheckSystemDate();
+				SetSplashProgress(3);
+				InitializeDB();
+				SetSplashProgress(4);
+				h7();
+				SetSplashProgress(5);
+				LoadMasterData();
+				CreateDataDirectories();
+				SetSplashProgress(6);
+				WriteProductTypeFile();
+				RunDailyTask();
+				SetSplashProgress(7);
+				StartClock();
+				StartUdpReceive();
+				Timer1.Start();
+				tmrDongleCheck_Tick(Timer1, EventArgs.Empty);
+				thread_loadzip = new System.Threading.Thread(ImportZipCsv);
+				thread_loadzip.IsBackground = true;
+				thread_loadzip.Start();
+				SetSplashProgress(8);
+				_isLoaded = true;
 			}
-			catch (Exception)
+			catch (Exception ex)
 			{
-				// Without the setting the screen keeps its designed size.
+				// A start step that fails (the settings, the date check, the database) ends the program with its message.
+				MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Information);
+				ProjectData.EndApp();
 			}
-			_isServer = IsServer;
-			_productKind = global::w.e.xet();
-			SetSplashProgress(1);
-			GetOtherVersionSetting();
-			CheckOsSetting();
-			SetSplashProgress(2);
-			CheckSystemDate();
-			SetSplashProgress(3);
-			InitializeDB();
-			SetSplashProgress(4);
-			h7();
-			SetSplashProgress(5);
-			LoadMasterData();
-			CreateDataDirectories();
-			SetSplashProgress(6);
-			WriteProductTypeFile();
-			RunDailyTask();
-			SetSplashProgress(7);
-			StartClock();
-			StartUdpReceive();
-			Timer1.Start();
-			tmrDongleCheck_Tick(Timer1, EventArgs.Empty);
-			thread_loadzip = new System.Threading.Thread(ImportZipCsv);
-			thread_loadzip.IsBackground = true;
-			thread_loadzip.Start();
-			SetSplashProgress(8);
-			_isLoaded = true;
 		}
 
 		private void MDIParentStart_Shown(object sender, EventArgs e)
