@@ -90,7 +90,7 @@ namespace EvviZo.Tests.Jobs
 		}
 	}
 
-	// Issue 6: the main window switches its screens through ChangeChildForm, the screens' Home/Return
+	// The main window switches its screens through ChangeChildForm, the screens' Home/Return
 	// buttons go back, and Home's buttons open their screens and dialogs.
 	public class MainWindowTests
 	{

@@ -6,8 +6,8 @@ using Xunit;
 
 namespace EvviZo.Tests.Jobs
 {
-	// Issue 10: the reservation screen's month calendar and the reservation entry, up to the table
-	// name, which comes from w.ac (blocked, issue 2).
+	// The reservation screen's month calendar and the reservation entry, up to the table
+	// name, which comes from w.ac.
 	public class ReserveTests
 	{
 		// The month calendar as the reservation screen holds it: moving to another day lays that

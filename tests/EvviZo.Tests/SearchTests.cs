@@ -3,8 +3,8 @@ using Xunit;
 
 namespace EvviZo.Tests.Jobs
 {
-	// Issue 8: the search screen hands over to reception and reservations through its left tabs
-	// (the searches themselves read their tables from w.ac, blocked by issue 2).
+	// The search screen hands over to reception and reservations through its left tabs
+	// (the searches themselves read their tables from w.ac).
 	public class SearchTests
 	{
 		[Theory]
