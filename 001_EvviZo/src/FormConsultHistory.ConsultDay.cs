@@ -10,12 +10,6 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : Form
 	{
-		// The consult day the daily panel shows: the date of ekarteConsultDateLabel.
-		private string ConsultDay
-		{
-			get { return ekarteConsultDateLabel.Text; }
-		}
-
 		// The date of a row of the consult date list (its first column).
 		private string ConsultDateOfRow(int row)
 		{
@@ -32,23 +26,13 @@ namespace EvviZo
 			}
 		}
 
-		// Gives the pet a consult on the day (GetHistoryId makes it when the day has none) and shows it.
+		// Gives the pet a consult on the day (K makes it when the day has none) and shows it.
 		private void AddConsultDay(string date)
 		{
-			try
+			if (K(date))
 			{
-				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
-				{
-					connection.Open();
-					GetHistoryId(date, connection.CreateCommand());
-				}
+				ShowConsultDay(date);
 			}
-			catch (Exception ex)
-			{
-				MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
-			ShowConsultDay(date);
 		}
 
 		// Adds images, PDFs or movies to the consult shown: each file is entered in the image table
@@ -78,7 +62,7 @@ namespace EvviZo
 				{
 					return;
 				}
-				string date = ConsultDay;
+				string date = wqv();
 				try
 				{
 					foreach (string file in dialog.FileNames)

@@ -483,13 +483,13 @@ namespace EvviZo
 		private void dispHistoryRadio_Click(object sender, EventArgs e)
 		{
 			// The karte of the day is shown again, now with the consults before it.
-			ShowConsultDay(ConsultDay);
+			ShowConsultDay(wqv());
 		}
 
 		private void dispOneRadio_Click(object sender, EventArgs e)
 		{
 			// The karte of the day is shown again, now alone.
-			ShowConsultDay(ConsultDay);
+			ShowConsultDay(wqv());
 		}
 
 		private void dp(object sender, EventArgs e)
@@ -508,7 +508,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			AddConsultDay(ConsultDay);
+			AddConsultDay(wqv());
 		}
 
 		private void ekarteAddConsultTodayButton_Click(object sender, EventArgs e)
@@ -648,7 +648,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = ConsultDay;
+			string date = wqv();
 			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(mta.w, date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
@@ -662,7 +662,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = ConsultDay;
+			string date = wqv();
 			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(mta.w, FindHistoryId(mta.w, date), date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
@@ -681,7 +681,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = ConsultDay;
+			string date = wqv();
 			if (a(FindHistoryId(mta.w, date), mta.w, date))
 			{
 				F(mta.w, date);
@@ -694,7 +694,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = ConsultDay;
+			string date = wqv();
 			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(mta.w, FindHistoryId(mta.w, date));
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
@@ -710,7 +710,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (SaveSpec(0, FindHistoryId(mta.w, ConsultDay)))
+			if (SaveSpec(0, FindHistoryId(mta.w, wqv())))
 			{
 				ShowSpecList();
 			}
@@ -768,7 +768,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = ConsultDay;
+			string date = wqv();
 			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, msz, mta, 0);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
@@ -1148,7 +1148,7 @@ namespace EvviZo
 					mzp[i] = true;
 				}
 			}
-			ShowConsultDay(ConsultDay);
+			ShowConsultDay(wqv());
 		}
 
 		private void y7(object sender, EventArgs e)

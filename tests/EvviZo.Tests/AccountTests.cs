@@ -23,7 +23,7 @@ namespace EvviZo.Tests.Jobs
 		// The control's own event, as a click on it raises it.
 		private static void Press(FormAccount screen, string control)
 		{
-			Reflect.Call(Reflect.Get(screen, control), "OnClick", EventArgs.Empty);
+			Reflect.Press(Reflect.Get(screen, control));
 		}
 
 		[Fact]

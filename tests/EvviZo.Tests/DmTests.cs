@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using System.Threading;
 using System.Windows.Forms;
 using C1.Win.C1Command;
 using C1.Win.C1FlexGrid;
@@ -9,30 +8,6 @@ using Xunit;
 
 namespace EvviZo.Tests.Jobs
 {
-	// Presses a control as the user does (its Click through the control), and keeps what a dialog's Load threw inside
-	// the message loop of ShowDialog (Mono hands it to Application.ThreadException).
-	internal sealed class Press : IDisposable
-	{
-		public readonly List<Exception> InLoop = new List<Exception>();
-		private readonly ThreadExceptionEventHandler handler;
-
-		public Press()
-		{
-			handler = (s, e) => InLoop.Add(e.Exception);
-			Application.ThreadException += handler;
-		}
-
-		public static void Click(object control)
-		{
-			Reflect.Call(control, "OnClick", EventArgs.Empty);
-		}
-
-		public void Dispose()
-		{
-			Application.ThreadException -= handler;
-		}
-	}
-
 	// The DM screen (Home's DM button, mode 11).
 	public class DmTests
 	{
@@ -57,7 +32,7 @@ namespace EvviZo.Tests.Jobs
 			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(dm, "t3", dm, EventArgs.Empty));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 
-			Press.Click(Field<Button>(dm, "_btn_home"));
+			Reflect.Press(Field<Button>(dm, "_btn_home"));
 			Assert.Equal(MDIParentStart.MODE_HOME, Reflect.Main().mode_prev);
 		}
 
@@ -66,12 +41,12 @@ namespace EvviZo.Tests.Jobs
 		public void NewSearchShowsTheConditionsOfItsDm()
 		{
 			FormDM dm = Open();
-			Press.Click(Field<Button>(dm, "_btn_dm_nomi_new"));
+			Reflect.Press(Field<Button>(dm, "_btn_dm_nomi_new"));
 
 			Assert.Equal(1, Field<C1DockingTab>(dm, "_c1tab_main").SelectedIndex);
 			Assert.Equal(FormDM.DmType.Nomi, Reflect.Get(dm, "otq"));
 			Assert.Equal(2, Field<C1DockingTab>(dm, "_c1tab_dm_search_type").SelectedIndex);
-			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(Field<Button>(dm, "_btn_go_serachlist")));
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Field<Button>(dm, "_btn_go_serachlist")));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}
 
@@ -81,7 +56,7 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormDM dm = Open();
 			Field<TextBox>(dm, "_tbx_fila_begindate").Text = "2027/2/10";
-			Press.Click(Field<Button>(dm, "_btn_fila_endmonth"));
+			Reflect.Press(Field<Button>(dm, "_btn_fila_endmonth"));
 			Assert.Equal("2027/03/09", Field<TextBox>(dm, "_tbx_fila_enddate").Text);
 
 			Field<CheckBox>(dm, "_cbx_list_pet_all").Checked = true;
@@ -105,7 +80,7 @@ namespace EvviZo.Tests.Jobs
 					grid[1, 2] = "5種混合";
 					Reflect.Click(f, "bia");
 				};
-				Press.Click(Field<Button>(dm, "_btn_vac_medic_edit"));
+				Reflect.Press(Field<Button>(dm, "_btn_vac_medic_edit"));
 				Assert.IsType<DialogDmVacMedicList>(Assert.Single(closer.Seen));
 			}
 			Assert.Equal("5種混合", Field<Label>(dm, "_lbl_vac_medic").Text);
@@ -116,12 +91,11 @@ namespace EvviZo.Tests.Jobs
 		public void PrintOpensTheDmPrintSetting()
 		{
 			FormDM dm = Open();
-			using (Press press = new Press())
 			using (ModalCloser closer = new ModalCloser())
 			{
-				Press.Click(Field<Button>(dm, "_btn_print_file_db"));
+				List<Exception> stops = Reflect.Stops(() => Reflect.Press(Field<Button>(dm, "_btn_print_file_db")));
 				Assert.IsType<DialogPrintSettingDm>(Assert.Single(closer.Seen));
-				Assert.IsType<TypeInitializationException>(Assert.Single(press.InLoop));
+				Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			}
 		}
 	}

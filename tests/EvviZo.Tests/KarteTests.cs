@@ -2,7 +2,6 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using System.Reflection;
-using System.Threading;
 using System.Windows.Forms;
 using EvviZo;
 using Xunit;
@@ -114,30 +113,12 @@ namespace EvviZo.Tests.Jobs
 			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
 		}
 
-		// What stops the screens' events while the action runs, as the program's unhandled
-		// exceptions would go.
-		private static List<Exception> Stops(Action action)
-		{
-			List<Exception> stops = new List<Exception>();
-			ThreadExceptionEventHandler record = (s, e) => stops.Add(e.Exception);
-			Application.ThreadException += record;
-			try
-			{
-				action();
-			}
-			finally
-			{
-				Application.ThreadException -= record;
-			}
-			return stops;
-		}
-
 		// Shows the dialog as its karte button does, works it once it is up, and closes it.
 		private static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen)
 		{
 			List<Form> forms = null;
 			dialog.Shown += (s, e) => work();
-			List<Exception> stops = Stops(() =>
+			List<Exception> stops = Reflect.Stops(() =>
 			{
 				using (ModalCloser closer = new ModalCloser())
 				{

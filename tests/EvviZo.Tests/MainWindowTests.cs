@@ -69,6 +69,29 @@ namespace EvviZo.Tests.Jobs
 			Call(form, handler, null, EventArgs.Empty);
 		}
 
+		// A control pressed as the user does: its own Click, through the handlers joined to it.
+		public static void Press(object control)
+		{
+			Call(control, "OnClick", EventArgs.Empty);
+		}
+
+		// What the action's events threw inside a message loop (Mono hands it to Application.ThreadException).
+		public static List<Exception> Stops(Action action)
+		{
+			List<Exception> stops = new List<Exception>();
+			System.Threading.ThreadExceptionEventHandler record = (s, e) => stops.Add(e.Exception);
+			Application.ThreadException += record;
+			try
+			{
+				action();
+			}
+			finally
+			{
+				Application.ThreadException -= record;
+			}
+			return stops;
+		}
+
 		// The default instance My.MyProject.Forms.MDIParentStart, as the screens reach it.
 		public static MDIParentStart Main()
 		{

@@ -18,11 +18,11 @@ namespace EvviZo.Tests.Jobs
 		public void PagesAndTheDayFollowTheirButtons()
 		{
 			FormSpreadsheet sheet = Open();
-			Press.Click(sheet.btn_byyear);
+			Reflect.Press(sheet.btn_byyear);
 			Assert.Same(sheet.C1DockingTabPage3, sheet.catab_daymonthyear.SelectedTab);
-			Press.Click(sheet.btn_byday);
+			Reflect.Press(sheet.btn_byday);
 
-			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_date_byday_today));
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(sheet.btn_date_byday_today));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 			Assert.Equal(DateTime.Today.ToString("yyyy/MM/dd"), sheet.tbx_date_byday.Text);
 		}
@@ -39,7 +39,7 @@ namespace EvviZo.Tests.Jobs
 					((CheckBox)Reflect.Get(f, "cbx_disp_excluded")).Checked = true;
 					Reflect.Click(f, "btn_ok_Click");
 				};
-				Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_disp_opt));
+				Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(sheet.btn_disp_opt));
 				Assert.IsType<TypeInitializationException>(stop.InnerException);
 				Assert.IsType<DialogSpreadSheetFilter>(Assert.Single(closer.Seen));
 			}
@@ -59,7 +59,7 @@ namespace EvviZo.Tests.Jobs
 					((TextBox)Reflect.Get(f, "tbx_cust_no")).Text = " 1001 ";
 					Reflect.Click(f, "btn_ok_Click");
 				};
-				Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_sales_byday_chg_cust_no));
+				Assert.ThrowsAny<Exception>(() => Reflect.Press(sheet.btn_sales_byday_chg_cust_no));
 			}
 			Assert.Equal("1001", sheet.tbx_cust_no_byday.Text);
 		}
@@ -71,7 +71,7 @@ namespace EvviZo.Tests.Jobs
 			FormSpreadsheet sheet = Open();
 			using (ModalCloser closer = new ModalCloser())
 			{
-				Press.Click(sheet.btn_unpaid_registDB);
+				Reflect.Press(sheet.btn_unpaid_registDB);
 				Assert.Equal("MessageBoxForm", Assert.Single(closer.Seen).GetType().Name);
 			}
 		}
@@ -84,7 +84,7 @@ namespace EvviZo.Tests.Jobs
 			FormSpreadsheet sheet = Open();
 			using (ModalCloser closer = new ModalCloser())
 			{
-				Press.Click(sheet.btn_output_file);
+				Reflect.Press(sheet.btn_output_file);
 				Assert.Equal(2, closer.Seen.Count);
 				Assert.IsType<DialogPck7Closing>(closer.Seen[0]);
 				Assert.Equal("締め処理", closer.Seen[1].Text);
@@ -96,7 +96,7 @@ namespace EvviZo.Tests.Jobs
 		public void PrintReachesThePrintSetting()
 		{
 			FormSpreadsheet sheet = Open();
-			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(sheet.btn_print));
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(sheet.btn_print));
 			Assert.Contains("DialogPrintSettingSpreadSheet", stop.InnerException.Message);
 		}
 
@@ -108,7 +108,7 @@ namespace EvviZo.Tests.Jobs
 		public void AnalysesStayBehindTheirPassword(string button)
 		{
 			FormSales menu = Reflect.ShowScreen(Reflect.Mode("MODE_SALES")).childFormSales;
-			Exception stop = Assert.ThrowsAny<Exception>(() => Press.Click(Reflect.Get(menu, button)));
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Reflect.Get(menu, button)));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}
 	}
