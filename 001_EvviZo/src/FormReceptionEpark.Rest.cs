@@ -121,6 +121,8 @@ namespace EvviZo
 			for (int c = 0; c < table.Columns.Count; c++) {
 				grid.Cols[grid.Cols.Fixed + c].Name = table.Columns[c].ColumnName;
 			}
+			// The rows' buttons stand in the column the list's edit mode finds them by.
+			grid.Cols[grid.Cols.Count - 1].Name = (string)global::g.kk.agnk();
 			grid.Rows.Count = grid.Rows.Fixed + table.Rows.Count;
 			for (int r = 0; r < table.Rows.Count; r++) {
 				for (int c = 0; c < table.Columns.Count; c++) {
@@ -349,6 +351,18 @@ namespace EvviZo
 			switch (dlg.select_action) {
 				case DialogVisitorActionButton.SelectAction.UnderExam:
 					OpenConsultHistory(visitor_id);
+					return;
+				case DialogVisitorActionButton.SelectAction.UnderExamViewOnly:
+					OpenConsultHistory(visitor_id, false);
+					return;
+				case DialogVisitorActionButton.SelectAction.EditVisitType:
+				case DialogVisitorActionButton.SelectAction.EditPurpose:
+					// The visitor's row is edited in the list, as its edit button does.
+					if (epark) {
+						btn_Exit_Epark_Click(btn, EventArgs.Empty);
+					} else {
+						btn_Exit_Click(btn, EventArgs.Empty);
+					}
 					return;
 				case DialogVisitorActionButton.SelectAction.Hospitalization:
 					if (epark) {

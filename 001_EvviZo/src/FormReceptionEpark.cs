@@ -559,13 +559,15 @@ namespace EvviZo
 			}
 		}
 
-		private void OpenConsultHistory(int visitor_id)
+		private void OpenConsultHistory(int visitor_id, bool underExam = true)
 		{
 			if (!global::w.e.xhk()) {
 				return;
 			}
 			string karte_no = GetKarteNoByVisitorId(visitor_id);
-			ChangeVisitorStatusById(visitor_id, VisitorStatus.UnderExam);
+			if (underExam) {
+				ChangeVisitorStatusById(visitor_id, VisitorStatus.UnderExam);
+			}
 			global::a.ab.Forms.MDIParentStart.wl(karte_no);
 			global::a.ab.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
 			global::w.e.xht(karte_no);

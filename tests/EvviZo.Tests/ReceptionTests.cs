@@ -19,7 +19,7 @@ namespace EvviZo.Tests.Jobs
 
 		// One row of today's visitors (or stays) as wide as the screen's list: visitor id, karte number and status
 		// 0 (waiting) all in the one hidden-named column.
-		private static DataTable OneRow()
+		private static DataTable OneRow(int status = 0)
 		{
 			DataTable table = new DataTable();
 			table.Columns.Add((string)global::g.kk.agna(), typeof(int));
@@ -27,7 +27,7 @@ namespace EvviZo.Tests.Jobs
 			{
 				table.Columns.Add("c" + c);
 			}
-			table.Rows.Add(0);
+			table.Rows.Add(status);
 			return table;
 		}
 
@@ -144,6 +144,48 @@ namespace EvviZo.Tests.Jobs
 			}
 			Assert.True(consult);
 			Assert.False(backToWaiting);
+		}
+
+		// A visitor's 来院種別変更 and 内容変更 put the visitor's row into the list's edit mode, where its cells are edited;
+		// the row's button, pressed again, ends the edit.
+		[Theory]
+		[InlineData("btn_edit_visitor_type")]
+		[InlineData("btn_edit_contents")]
+		public void VisitorEditActionsEditTheVisitorsRow(string action)
+		{
+			FormReceptionEpark screen = Screen();
+			Button row = VisitorButton(screen, false, 0);
+			bool chosen = false;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f =>
+				{
+					if (f is DialogVisitorActionButton && !chosen) Reflect.Press(Reflect.Get(f, action));
+					chosen = true;
+				};
+				Reflect.Press(row);
+				Assert.True((bool)Reflect.Call(screen, "isRowEditMode"));
+				Assert.True(((C1.Win.C1FlexGrid.C1FlexGrid)Reflect.Get(screen, "c1fg_visitor")).AllowEditing);
+				Reflect.Press(row);
+			}
+			Assert.False((bool)Reflect.Call(screen, "isRowEditMode"));
+		}
+
+		// An ended visitor's 閲覧 opens the e-karte to look only; the e-karte is for registered users, so the
+		// licence refusal is shown.
+		[Fact]
+		public void EndedVisitorsViewOnlyAsksForTheLicence()
+		{
+			FormReceptionEpark screen = Screen();
+			Button row = VisitorButton(screen, false, 0);
+			Reflect.Set(screen, "m_vTblVisitorList_All", OneRow((int)FormReceptionEpark.VisitorStatus.EndExam));
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => { if (f is DialogVisitorActionButton) Reflect.Press(Reflect.Get(f, "btn_under_exam_viewonly")); };
+				Reflect.Press(row);
+				Assert.Equal(2, closer.Seen.Count);
+			}
+			Assert.Equal(FormReceptionEpark.VisitorStatus.EndExam, Reflect.Call(screen, "GetVisitorStatusById", (int)FormReceptionEpark.VisitorStatus.EndExam));
 		}
 
 		// A stay's button opens the stay's actions for what the stay allows: whether the pet came today is read
