@@ -50,7 +50,7 @@ namespace EvviZo
 			this.btn_close.Name = "btn_close";
 			this.btn_close.Size = new System.Drawing.Size(100, 30);
 			this.btn_close.UseVisualStyleBackColor = true;
-			this.btn_close.Text = "Close";
+			this.btn_close.Text = "閉じる";
 			//
 			// C1DockingTab1
 			//
@@ -91,14 +91,14 @@ namespace EvviZo
 			this.rbtn_all.Location = new System.Drawing.Point(8, 334);
 			this.rbtn_all.Name = "rbtn_all";
 			this.rbtn_all.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_all.Text = "All";
+			this.rbtn_all.Text = "全て";
 			//
 			// rbtn_pet_select
 			//
 			this.rbtn_pet_select.Location = new System.Drawing.Point(154, 334);
 			this.rbtn_pet_select.Name = "rbtn_pet_select";
 			this.rbtn_pet_select.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_pet_select.Text = "Pet select";
+			this.rbtn_pet_select.Text = "ペット選択";
 			//
 			// c1fg_hosp
 			//
@@ -118,7 +118,7 @@ namespace EvviZo
 			this.lbl_pet_name.Location = new System.Drawing.Point(8, 540);
 			this.lbl_pet_name.Name = "lbl_pet_name";
 			this.lbl_pet_name.Size = new System.Drawing.Size(120, 20);
-			this.lbl_pet_name.Text = "Pet name";
+			this.lbl_pet_name.Text = "ペット名";
 			//
 			// GroupBox1
 			//

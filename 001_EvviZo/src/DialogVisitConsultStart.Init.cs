@@ -43,21 +43,21 @@ namespace EvviZo
          this.lbl_petname.Location = new System.Drawing.Point(260, 8);
          this.lbl_petname.Name = "lbl_petname";
          this.lbl_petname.Size = new System.Drawing.Size(120, 20);
-         this.lbl_petname.Text = "Petname";
+         this.lbl_petname.Text = "";
          //
          // lbl_custname
          //
          this.lbl_custname.Location = new System.Drawing.Point(386, 8);
          this.lbl_custname.Name = "lbl_custname";
          this.lbl_custname.Size = new System.Drawing.Size(120, 20);
-         this.lbl_custname.Text = "Custname";
+         this.lbl_custname.Text = "";
          //
          // lbl_karte_no
          //
          this.lbl_karte_no.Location = new System.Drawing.Point(512, 8);
          this.lbl_karte_no.Name = "lbl_karte_no";
          this.lbl_karte_no.Size = new System.Drawing.Size(120, 20);
-         this.lbl_karte_no.Text = "Karte no";
+         this.lbl_karte_no.Text = "";
          //
          // Label4
          //
@@ -80,7 +80,7 @@ namespace EvviZo
          this.btn_cancel.Name = "btn_cancel";
          this.btn_cancel.Size = new System.Drawing.Size(100, 30);
          this.btn_cancel.UseVisualStyleBackColor = true;
-         this.btn_cancel.Text = "Cancel";
+         this.btn_cancel.Text = "キャンセル";
          //
          // btn_changeonly
          //
@@ -88,7 +88,7 @@ namespace EvviZo
          this.btn_changeonly.Name = "btn_changeonly";
          this.btn_changeonly.Size = new System.Drawing.Size(100, 30);
          this.btn_changeonly.UseVisualStyleBackColor = true;
-         this.btn_changeonly.Text = "Changeonly";
+         this.btn_changeonly.Text = "変更のみ";
          //
          // btn_change_move
          //
@@ -96,7 +96,7 @@ namespace EvviZo
          this.btn_change_move.Name = "btn_change_move";
          this.btn_change_move.Size = new System.Drawing.Size(100, 30);
          this.btn_change_move.UseVisualStyleBackColor = true;
-         this.btn_change_move.Text = "Change move";
+         this.btn_change_move.Text = "変更して移動";
          //
          // pbx_icon
          //
@@ -109,7 +109,7 @@ namespace EvviZo
          this.lbl_msg.Location = new System.Drawing.Point(46, 8);
          this.lbl_msg.Name = "lbl_msg";
          this.lbl_msg.Size = new System.Drawing.Size(120, 20);
-         this.lbl_msg.Text = "Msg";
+         this.lbl_msg.Text = "診察を開始しますか？";
          //
          // DialogVisitConsultStart
          //

@@ -36,7 +36,7 @@ namespace EvviZo
          this.btn_dummy.Name = "btn_dummy";
          this.btn_dummy.Size = new System.Drawing.Size(100, 30);
          this.btn_dummy.UseVisualStyleBackColor = true;
-         this.btn_dummy.Text = "Dummy";
+         this.btn_dummy.Text = "";
          //
          // btn_cancel
          //
@@ -44,7 +44,7 @@ namespace EvviZo
          this.btn_cancel.Name = "btn_cancel";
          this.btn_cancel.Size = new System.Drawing.Size(100, 30);
          this.btn_cancel.UseVisualStyleBackColor = true;
-         this.btn_cancel.Text = "Cancel";
+         this.btn_cancel.Text = "キャンセル";
          //
          // btn_ok
          //
@@ -52,7 +52,7 @@ namespace EvviZo
          this.btn_ok.Name = "btn_ok";
          this.btn_ok.Size = new System.Drawing.Size(100, 30);
          this.btn_ok.UseVisualStyleBackColor = true;
-         this.btn_ok.Text = "Ok";
+         this.btn_ok.Text = "OK";
          //
          // Label1
          //
@@ -79,14 +79,14 @@ namespace EvviZo
          this.lbl_karte_no.Location = new System.Drawing.Point(290, 54);
          this.lbl_karte_no.Name = "lbl_karte_no";
          this.lbl_karte_no.Size = new System.Drawing.Size(120, 20);
-         this.lbl_karte_no.Text = "Karte no";
+         this.lbl_karte_no.Text = "カルテ番号";
          //
          // lbl_pet_name
          //
          this.lbl_pet_name.Location = new System.Drawing.Point(416, 54);
          this.lbl_pet_name.Name = "lbl_pet_name";
          this.lbl_pet_name.Size = new System.Drawing.Size(120, 20);
-         this.lbl_pet_name.Text = "Pet name";
+         this.lbl_pet_name.Text = "ペット名";
          //
          // Label3
          //

@@ -40,7 +40,7 @@ namespace EvviZo
          this.btn_close.Name = "btn_close";
          this.btn_close.Size = new System.Drawing.Size(100, 30);
          this.btn_close.UseVisualStyleBackColor = true;
-         this.btn_close.Text = "Close";
+         this.btn_close.Text = "閉じる";
          //
          // btn_dummy
          //
@@ -48,21 +48,21 @@ namespace EvviZo
          this.btn_dummy.Name = "btn_dummy";
          this.btn_dummy.Size = new System.Drawing.Size(100, 30);
          this.btn_dummy.UseVisualStyleBackColor = true;
-         this.btn_dummy.Text = "Dummy";
+         this.btn_dummy.Text = "";
          //
          // lbl_pet_name
          //
          this.lbl_pet_name.Location = new System.Drawing.Point(686, 8);
          this.lbl_pet_name.Name = "lbl_pet_name";
          this.lbl_pet_name.Size = new System.Drawing.Size(120, 20);
-         this.lbl_pet_name.Text = "Pet name";
+         this.lbl_pet_name.Text = "ペット名";
          //
          // lbl_cust_no
          //
          this.lbl_cust_no.Location = new System.Drawing.Point(812, 8);
          this.lbl_cust_no.Name = "lbl_cust_no";
          this.lbl_cust_no.Size = new System.Drawing.Size(120, 20);
-         this.lbl_cust_no.Text = "Cust no";
+         this.lbl_cust_no.Text = "顧客番号";
          //
          // Label2
          //
@@ -103,7 +103,7 @@ namespace EvviZo
          this.lbl_cust_no_and_name.Location = new System.Drawing.Point(474, 80);
          this.lbl_cust_no_and_name.Name = "lbl_cust_no_and_name";
          this.lbl_cust_no_and_name.Size = new System.Drawing.Size(120, 20);
-         this.lbl_cust_no_and_name.Text = "Cust no and name";
+         this.lbl_cust_no_and_name.Text = "";
          //
          // Label6
          //

@@ -53,7 +53,7 @@ namespace EvviZo
 			this.btn_under_exam.Name = "btn_under_exam";
 			this.btn_under_exam.Size = new System.Drawing.Size(100, 30);
 			this.btn_under_exam.UseVisualStyleBackColor = true;
-			this.btn_under_exam.Text = "Under exam";
+			this.btn_under_exam.Text = "診察開始";
 			//
 			// btn_under_exam_viewonly
 			//
@@ -61,7 +61,7 @@ namespace EvviZo
 			this.btn_under_exam_viewonly.Name = "btn_under_exam_viewonly";
 			this.btn_under_exam_viewonly.Size = new System.Drawing.Size(100, 30);
 			this.btn_under_exam_viewonly.UseVisualStyleBackColor = true;
-			this.btn_under_exam_viewonly.Text = "Under exam viewonly";
+			this.btn_under_exam_viewonly.Text = "閲覧";
 			//
 			// btn_skip
 			//
@@ -69,7 +69,7 @@ namespace EvviZo
 			this.btn_skip.Name = "btn_skip";
 			this.btn_skip.Size = new System.Drawing.Size(100, 30);
 			this.btn_skip.UseVisualStyleBackColor = true;
-			this.btn_skip.Text = "Skip";
+			this.btn_skip.Text = "スキップ";
 			//
 			// btn_hosp
 			//
@@ -77,7 +77,7 @@ namespace EvviZo
 			this.btn_hosp.Name = "btn_hosp";
 			this.btn_hosp.Size = new System.Drawing.Size(100, 30);
 			this.btn_hosp.UseVisualStyleBackColor = true;
-			this.btn_hosp.Text = "Hosp";
+			this.btn_hosp.Text = "入院";
 			//
 			// btn_account
 			//
@@ -85,7 +85,7 @@ namespace EvviZo
 			this.btn_account.Name = "btn_account";
 			this.btn_account.Size = new System.Drawing.Size(100, 30);
 			this.btn_account.UseVisualStyleBackColor = true;
-			this.btn_account.Text = "Account";
+			this.btn_account.Text = "会計";
 			//
 			// btn_edit_visitor_type
 			//
@@ -93,7 +93,7 @@ namespace EvviZo
 			this.btn_edit_visitor_type.Name = "btn_edit_visitor_type";
 			this.btn_edit_visitor_type.Size = new System.Drawing.Size(100, 30);
 			this.btn_edit_visitor_type.UseVisualStyleBackColor = true;
-			this.btn_edit_visitor_type.Text = "Edit visitor type";
+			this.btn_edit_visitor_type.Text = "来院種別変更";
 			//
 			// btn_chg_waiting
 			//
@@ -101,7 +101,7 @@ namespace EvviZo
 			this.btn_chg_waiting.Name = "btn_chg_waiting";
 			this.btn_chg_waiting.Size = new System.Drawing.Size(100, 30);
 			this.btn_chg_waiting.UseVisualStyleBackColor = true;
-			this.btn_chg_waiting.Text = "Chg waiting";
+			this.btn_chg_waiting.Text = "待ちに戻す";
 			//
 			// btn_end_exam
 			//
@@ -109,7 +109,7 @@ namespace EvviZo
 			this.btn_end_exam.Name = "btn_end_exam";
 			this.btn_end_exam.Size = new System.Drawing.Size(100, 30);
 			this.btn_end_exam.UseVisualStyleBackColor = true;
-			this.btn_end_exam.Text = "End exam";
+			this.btn_end_exam.Text = "診察終了";
 			//
 			// btn_out
 			//
@@ -117,7 +117,7 @@ namespace EvviZo
 			this.btn_out.Name = "btn_out";
 			this.btn_out.Size = new System.Drawing.Size(100, 30);
 			this.btn_out.UseVisualStyleBackColor = true;
-			this.btn_out.Text = "Out";
+			this.btn_out.Text = "外出";
 			//
 			// btn_dummy
 			//
@@ -125,7 +125,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(100, 30);
 			this.btn_dummy.UseVisualStyleBackColor = true;
-			this.btn_dummy.Text = "Dummy";
+			this.btn_dummy.Text = "";
 			//
 			// FlowLayoutPanel1
 			//
@@ -214,7 +214,7 @@ namespace EvviZo
 			this.btn_edit_status.Name = "btn_edit_status";
 			this.btn_edit_status.Size = new System.Drawing.Size(100, 30);
 			this.btn_edit_status.UseVisualStyleBackColor = true;
-			this.btn_edit_status.Text = "Edit status";
+			this.btn_edit_status.Text = "状態変更";
 			//
 			// btn_edit_contents
 			//
@@ -222,7 +222,7 @@ namespace EvviZo
 			this.btn_edit_contents.Name = "btn_edit_contents";
 			this.btn_edit_contents.Size = new System.Drawing.Size(100, 30);
 			this.btn_edit_contents.UseVisualStyleBackColor = true;
-			this.btn_edit_contents.Text = "Edit contents";
+			this.btn_edit_contents.Text = "内容変更";
 			//
 			// pnl_end_exam_and_account
 			//
@@ -237,7 +237,7 @@ namespace EvviZo
 			this.btn_end_exam_and_account.Name = "btn_end_exam_and_account";
 			this.btn_end_exam_and_account.Size = new System.Drawing.Size(100, 30);
 			this.btn_end_exam_and_account.UseVisualStyleBackColor = true;
-			this.btn_end_exam_and_account.Text = "End exam and account";
+			this.btn_end_exam_and_account.Text = "診察終了・会計";
 			//
 			// sender_btn
 			//
@@ -245,7 +245,7 @@ namespace EvviZo
 			this.sender_btn.Name = "sender_btn";
 			this.sender_btn.Size = new System.Drawing.Size(100, 30);
 			this.sender_btn.UseVisualStyleBackColor = true;
-			this.sender_btn.Text = "Sender btn";
+			this.sender_btn.Text = "";
 			//
 			// DialogVisitorActionButton
 			//

@@ -60,7 +60,7 @@ namespace EvviZo
 			this.btn_search.Name = "btn_search";
 			this.btn_search.Size = new System.Drawing.Size(100, 30);
 			this.btn_search.UseVisualStyleBackColor = true;
-			this.btn_search.Text = "Search";
+			this.btn_search.Text = "検索";
 			//
 			// btn_cust_pet
 			//
@@ -68,7 +68,7 @@ namespace EvviZo
 			this.btn_cust_pet.Name = "btn_cust_pet";
 			this.btn_cust_pet.Size = new System.Drawing.Size(100, 30);
 			this.btn_cust_pet.UseVisualStyleBackColor = true;
-			this.btn_cust_pet.Text = "Cust pet";
+			this.btn_cust_pet.Text = "新規";
 			//
 			// btn_pet
 			//
@@ -76,7 +76,7 @@ namespace EvviZo
 			this.btn_pet.Name = "btn_pet";
 			this.btn_pet.Size = new System.Drawing.Size(100, 30);
 			this.btn_pet.UseVisualStyleBackColor = true;
-			this.btn_pet.Text = "Pet";
+			this.btn_pet.Text = "ペット";
 			//
 			// c1fg_reserve
 			//
@@ -90,7 +90,7 @@ namespace EvviZo
 			this.btn_reserve.Name = "btn_reserve";
 			this.btn_reserve.Size = new System.Drawing.Size(100, 30);
 			this.btn_reserve.UseVisualStyleBackColor = true;
-			this.btn_reserve.Text = "Reserve";
+			this.btn_reserve.Text = "予約";
 			//
 			// btn_dummy
 			//
@@ -98,7 +98,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(100, 30);
 			this.btn_dummy.UseVisualStyleBackColor = true;
-			this.btn_dummy.Text = "Dummy";
+			this.btn_dummy.Text = "";
 			//
 			// btn_cancel
 			//
@@ -106,7 +106,7 @@ namespace EvviZo
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			this.btn_cancel.Text = "Cancel";
+			this.btn_cancel.Text = "キャンセル";
 			//
 			// tbx_cust_no
 			//
@@ -139,7 +139,7 @@ namespace EvviZo
 			this.lbl_cust_name_by_cust_no.Location = new System.Drawing.Point(260, 420);
 			this.lbl_cust_name_by_cust_no.Name = "lbl_cust_name_by_cust_no";
 			this.lbl_cust_name_by_cust_no.Size = new System.Drawing.Size(120, 20);
-			this.lbl_cust_name_by_cust_no.Text = "Cust name by cust no";
+			this.lbl_cust_name_by_cust_no.Text = "";
 			//
 			// GroupBox1
 			//
@@ -196,7 +196,7 @@ namespace EvviZo
 			this.btn_reception_karte.Name = "btn_reception_karte";
 			this.btn_reception_karte.Size = new System.Drawing.Size(100, 30);
 			this.btn_reception_karte.UseVisualStyleBackColor = true;
-			this.btn_reception_karte.Text = "Reception karte";
+			this.btn_reception_karte.Text = "受付";
 			//
 			// Label7
 			//
@@ -216,14 +216,14 @@ namespace EvviZo
 			this.lbl_pet_name.Location = new System.Drawing.Point(164, 558);
 			this.lbl_pet_name.Name = "lbl_pet_name";
 			this.lbl_pet_name.Size = new System.Drawing.Size(120, 20);
-			this.lbl_pet_name.Text = "Pet name";
+			this.lbl_pet_name.Text = "ペット名";
 			//
 			// lbl_cust_name_by_karte_no
 			//
 			this.lbl_cust_name_by_karte_no.Location = new System.Drawing.Point(290, 558);
 			this.lbl_cust_name_by_karte_no.Name = "lbl_cust_name_by_karte_no";
 			this.lbl_cust_name_by_karte_no.Size = new System.Drawing.Size(120, 20);
-			this.lbl_cust_name_by_karte_no.Text = "Cust name by karte no";
+			this.lbl_cust_name_by_karte_no.Text = "";
 			//
 			// Label9
 			//
@@ -244,14 +244,14 @@ namespace EvviZo
 			this.lbl_warn_none_cust_no.Location = new System.Drawing.Point(668, 558);
 			this.lbl_warn_none_cust_no.Name = "lbl_warn_none_cust_no";
 			this.lbl_warn_none_cust_no.Size = new System.Drawing.Size(120, 20);
-			this.lbl_warn_none_cust_no.Text = "Warn none cust no";
+			this.lbl_warn_none_cust_no.Text = "該当する顧客がありません";
 			//
 			// lbl_warn_none_karte_no1
 			//
 			this.lbl_warn_none_karte_no1.Location = new System.Drawing.Point(794, 558);
 			this.lbl_warn_none_karte_no1.Name = "lbl_warn_none_karte_no1";
 			this.lbl_warn_none_karte_no1.Size = new System.Drawing.Size(120, 20);
-			this.lbl_warn_none_karte_no1.Text = "Warn none karte no1";
+			this.lbl_warn_none_karte_no1.Text = "該当するカルテ番号が";
 			//
 			// Panel1
 			//
@@ -264,7 +264,7 @@ namespace EvviZo
 			this.lbl_warn_none_karte_no2.Location = new System.Drawing.Point(474, 587);
 			this.lbl_warn_none_karte_no2.Name = "lbl_warn_none_karte_no2";
 			this.lbl_warn_none_karte_no2.Size = new System.Drawing.Size(120, 20);
-			this.lbl_warn_none_karte_no2.Text = "Warn none karte no2";
+			this.lbl_warn_none_karte_no2.Text = "ありません";
 			//
 			// btn_reception_cust_no
 			//
@@ -272,7 +272,7 @@ namespace EvviZo
 			this.btn_reception_cust_no.Name = "btn_reception_cust_no";
 			this.btn_reception_cust_no.Size = new System.Drawing.Size(100, 30);
 			this.btn_reception_cust_no.UseVisualStyleBackColor = true;
-			this.btn_reception_cust_no.Text = "Reception cust no";
+			this.btn_reception_cust_no.Text = "受付";
 			//
 			// btn_chkon_all
 			//
@@ -280,7 +280,7 @@ namespace EvviZo
 			this.btn_chkon_all.Name = "btn_chkon_all";
 			this.btn_chkon_all.Size = new System.Drawing.Size(100, 30);
 			this.btn_chkon_all.UseVisualStyleBackColor = true;
-			this.btn_chkon_all.Text = "Chkon all";
+			this.btn_chkon_all.Text = "全選択";
 			//
 			// btn_chkoff_all
 			//
@@ -288,7 +288,7 @@ namespace EvviZo
 			this.btn_chkoff_all.Name = "btn_chkoff_all";
 			this.btn_chkoff_all.Size = new System.Drawing.Size(100, 30);
 			this.btn_chkoff_all.UseVisualStyleBackColor = true;
-			this.btn_chkoff_all.Text = "Chkoff all";
+			this.btn_chkoff_all.Text = "全解除";
 			//
 			// btn_firstvisit_reserve
 			//
@@ -296,7 +296,7 @@ namespace EvviZo
 			this.btn_firstvisit_reserve.Name = "btn_firstvisit_reserve";
 			this.btn_firstvisit_reserve.Size = new System.Drawing.Size(100, 30);
 			this.btn_firstvisit_reserve.UseVisualStyleBackColor = true;
-			this.btn_firstvisit_reserve.Text = "Firstvisit reserve";
+			this.btn_firstvisit_reserve.Text = "初診予約";
 			//
 			// Label10
 			//

@@ -35,7 +35,7 @@ namespace EvviZo
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			this.btn_cancel.Text = "Cancel";
+			this.btn_cancel.Text = "キャンセル";
 			//
 			// btn_chkoff_all
 			//
@@ -43,7 +43,7 @@ namespace EvviZo
 			this.btn_chkoff_all.Name = "btn_chkoff_all";
 			this.btn_chkoff_all.Size = new System.Drawing.Size(100, 30);
 			this.btn_chkoff_all.UseVisualStyleBackColor = true;
-			this.btn_chkoff_all.Text = "Chkoff all";
+			this.btn_chkoff_all.Text = "全解除";
 			//
 			// btn_chkon_all
 			//
@@ -51,7 +51,7 @@ namespace EvviZo
 			this.btn_chkon_all.Name = "btn_chkon_all";
 			this.btn_chkon_all.Size = new System.Drawing.Size(100, 30);
 			this.btn_chkon_all.UseVisualStyleBackColor = true;
-			this.btn_chkon_all.Text = "Chkon all";
+			this.btn_chkon_all.Text = "全選択";
 			//
 			// btn_reception_cust_no
 			//
@@ -59,21 +59,21 @@ namespace EvviZo
 			this.btn_reception_cust_no.Name = "btn_reception_cust_no";
 			this.btn_reception_cust_no.Size = new System.Drawing.Size(100, 30);
 			this.btn_reception_cust_no.UseVisualStyleBackColor = true;
-			this.btn_reception_cust_no.Text = "Reception cust no";
+			this.btn_reception_cust_no.Text = "受付";
 			//
 			// lbl_cust_no
 			//
 			this.lbl_cust_no.Location = new System.Drawing.Point(8, 54);
 			this.lbl_cust_no.Name = "lbl_cust_no";
 			this.lbl_cust_no.Size = new System.Drawing.Size(120, 20);
-			this.lbl_cust_no.Text = "Cust no";
+			this.lbl_cust_no.Text = "";
 			//
 			// lbl_cust_name
 			//
 			this.lbl_cust_name.Location = new System.Drawing.Point(134, 54);
 			this.lbl_cust_name.Name = "lbl_cust_name";
 			this.lbl_cust_name.Size = new System.Drawing.Size(120, 20);
-			this.lbl_cust_name.Text = "Cust name";
+			this.lbl_cust_name.Text = "";
 			//
 			// Label3
 			//

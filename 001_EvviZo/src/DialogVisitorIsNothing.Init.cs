@@ -23,7 +23,7 @@ namespace EvviZo
 			this.lbl_msg.Location = new System.Drawing.Point(8, 8);
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new System.Drawing.Size(120, 20);
-			this.lbl_msg.Text = "Msg";
+			this.lbl_msg.Text = "";
 			//
 			// btn_visit
 			//
@@ -31,7 +31,7 @@ namespace EvviZo
 			this.btn_visit.Name = "btn_visit";
 			this.btn_visit.Size = new System.Drawing.Size(100, 30);
 			this.btn_visit.UseVisualStyleBackColor = true;
-			this.btn_visit.Text = "Visit";
+			this.btn_visit.Text = "来院";
 			//
 			// btn_not_visit
 			//
@@ -39,7 +39,7 @@ namespace EvviZo
 			this.btn_not_visit.Name = "btn_not_visit";
 			this.btn_not_visit.Size = new System.Drawing.Size(100, 30);
 			this.btn_not_visit.UseVisualStyleBackColor = true;
-			this.btn_not_visit.Text = "Not visit";
+			this.btn_not_visit.Text = "来院なし";
 			//
 			// Panel1
 			//
@@ -55,7 +55,7 @@ namespace EvviZo
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			this.btn_cancel.Text = "Cancel";
+			this.btn_cancel.Text = "キャンセル";
 			//
 			// pbx_icon
 			//

@@ -46,7 +46,7 @@ namespace EvviZo
 			this.btn_wait.Name = "btn_wait";
 			this.btn_wait.Size = new System.Drawing.Size(100, 30);
 			this.btn_wait.UseVisualStyleBackColor = true;
-			this.btn_wait.Text = "Wait";
+			this.btn_wait.Text = "待ち";
 			//
 			// pnl_hosp
 			//
@@ -61,7 +61,7 @@ namespace EvviZo
 			this.btn_under_exam.Name = "btn_under_exam";
 			this.btn_under_exam.Size = new System.Drawing.Size(100, 30);
 			this.btn_under_exam.UseVisualStyleBackColor = true;
-			this.btn_under_exam.Text = "Under exam";
+			this.btn_under_exam.Text = "診察中";
 			//
 			// pnl_account
 			//
@@ -76,7 +76,7 @@ namespace EvviZo
 			this.btn_end.Name = "btn_end";
 			this.btn_end.Size = new System.Drawing.Size(100, 30);
 			this.btn_end.UseVisualStyleBackColor = true;
-			this.btn_end.Text = "End";
+			this.btn_end.Text = "診察終了";
 			//
 			// btn_dummy
 			//
@@ -84,7 +84,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(100, 30);
 			this.btn_dummy.UseVisualStyleBackColor = true;
-			this.btn_dummy.Text = "Dummy";
+			this.btn_dummy.Text = "";
 			//
 			// sender_btn
 			//
@@ -92,7 +92,7 @@ namespace EvviZo
 			this.sender_btn.Name = "sender_btn";
 			this.sender_btn.Size = new System.Drawing.Size(100, 30);
 			this.sender_btn.UseVisualStyleBackColor = true;
-			this.sender_btn.Text = "Sender btn";
+			this.sender_btn.Text = "";
 			//
 			// DialogVisitorStatusEdit
 			//
