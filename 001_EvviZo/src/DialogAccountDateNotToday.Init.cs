@@ -55,7 +55,7 @@ namespace EvviZo
 			this.btn_continue.Name = "btn_continue";
 			this.btn_continue.Size = new Size(90, 28);
 			this.btn_continue.TabIndex = 3;
-			this.btn_continue.Text = "continue";
+			this.btn_continue.Text = "続行";
 			this.btn_continue.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_continue);
 			//
@@ -65,7 +65,7 @@ namespace EvviZo
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new Size(120, 20);
 			this.lbl_msg.TabIndex = 4;
-			this.lbl_msg.Text = "msg";
+			this.lbl_msg.Text = "";
 			this.lbl_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_msg);
 			//
@@ -83,7 +83,7 @@ namespace EvviZo
 			this.lbl_info1.Name = "lbl_info1";
 			this.lbl_info1.Size = new Size(120, 20);
 			this.lbl_info1.TabIndex = 6;
-			this.lbl_info1.Text = "info1";
+			this.lbl_info1.Text = "";
 			this.lbl_info1.AutoSize = false;
 			this.Controls.Add(this.lbl_info1);
 			//
@@ -93,7 +93,7 @@ namespace EvviZo
 			this.lbl_info2.Name = "lbl_info2";
 			this.lbl_info2.Size = new Size(120, 20);
 			this.lbl_info2.TabIndex = 7;
-			this.lbl_info2.Text = "info2";
+			this.lbl_info2.Text = "";
 			this.lbl_info2.AutoSize = false;
 			this.Controls.Add(this.lbl_info2);
 			//

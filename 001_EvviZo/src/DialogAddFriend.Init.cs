@@ -188,7 +188,7 @@ namespace EvviZo
 			this.lbl_tel1.Name = "lbl_tel1";
 			this.lbl_tel1.Size = new Size(120, 20);
 			this.lbl_tel1.TabIndex = 17;
-			this.lbl_tel1.Text = "tel1";
+			this.lbl_tel1.Text = "";
 			this.lbl_tel1.AutoSize = false;
 			this.Controls.Add(this.lbl_tel1);
 			//

@@ -40,7 +40,7 @@ namespace EvviZo
             this.lbl_karte_no.Location = new System.Drawing.Point(134, 8);
             this.lbl_karte_no.Name = "lbl_karte_no";
             this.lbl_karte_no.Size = new System.Drawing.Size(120, 20);
-            this.lbl_karte_no.Text = "Karte no";
+            this.lbl_karte_no.Text = "";
             //
             // Panel1
             //
@@ -56,7 +56,7 @@ namespace EvviZo
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
             this.btn_cancel.UseVisualStyleBackColor = true;
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // btn_yes
             //
@@ -64,7 +64,7 @@ namespace EvviZo
             this.btn_yes.Name = "btn_yes";
             this.btn_yes.Size = new System.Drawing.Size(100, 30);
             this.btn_yes.UseVisualStyleBackColor = true;
-            this.btn_yes.Text = "Yes";
+            this.btn_yes.Text = "はい";
             //
             // pbx_icon
             //
@@ -83,7 +83,7 @@ namespace EvviZo
             this.cbx_change_all.Location = new System.Drawing.Point(164, 62);
             this.cbx_change_all.Name = "cbx_change_all";
             this.cbx_change_all.Size = new System.Drawing.Size(140, 22);
-            this.cbx_change_all.Text = "Change all";
+            this.cbx_change_all.Text = "すべて変更";
             //
             // DialogChangeAttending
             //

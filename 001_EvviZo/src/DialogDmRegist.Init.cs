@@ -123,70 +123,70 @@ namespace EvviZo
             this.lbl_regist_user5.Location = new System.Drawing.Point(8, 192);
             this.lbl_regist_user5.Name = "lbl_regist_user5";
             this.lbl_regist_user5.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user5.Text = "Regist user5";
+            this.lbl_regist_user5.Text = "登録者5";
             //
             // lbl_regist_user4
             //
             this.lbl_regist_user4.Location = new System.Drawing.Point(134, 192);
             this.lbl_regist_user4.Name = "lbl_regist_user4";
             this.lbl_regist_user4.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user4.Text = "Regist user4";
+            this.lbl_regist_user4.Text = "登録者4";
             //
             // lbl_regist_user3
             //
             this.lbl_regist_user3.Location = new System.Drawing.Point(260, 192);
             this.lbl_regist_user3.Name = "lbl_regist_user3";
             this.lbl_regist_user3.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user3.Text = "Regist user3";
+            this.lbl_regist_user3.Text = "登録者3";
             //
             // lbl_regist_user2
             //
             this.lbl_regist_user2.Location = new System.Drawing.Point(386, 192);
             this.lbl_regist_user2.Name = "lbl_regist_user2";
             this.lbl_regist_user2.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user2.Text = "Regist user2";
+            this.lbl_regist_user2.Text = "登録者2";
             //
             // rbtn_regist_user5
             //
             this.rbtn_regist_user5.Location = new System.Drawing.Point(512, 192);
             this.rbtn_regist_user5.Name = "rbtn_regist_user5";
             this.rbtn_regist_user5.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user5.Text = "Regist user5";
+            this.rbtn_regist_user5.Text = "登録者5";
             //
             // rbtn_regist_user4
             //
             this.rbtn_regist_user4.Location = new System.Drawing.Point(658, 192);
             this.rbtn_regist_user4.Name = "rbtn_regist_user4";
             this.rbtn_regist_user4.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user4.Text = "Regist user4";
+            this.rbtn_regist_user4.Text = "登録者4";
             //
             // rbtn_regist_user3
             //
             this.rbtn_regist_user3.Location = new System.Drawing.Point(804, 192);
             this.rbtn_regist_user3.Name = "rbtn_regist_user3";
             this.rbtn_regist_user3.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user3.Text = "Regist user3";
+            this.rbtn_regist_user3.Text = "登録者3";
             //
             // rbtn_regist_user2
             //
             this.rbtn_regist_user2.Location = new System.Drawing.Point(8, 220);
             this.rbtn_regist_user2.Name = "rbtn_regist_user2";
             this.rbtn_regist_user2.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user2.Text = "Regist user2";
+            this.rbtn_regist_user2.Text = "登録者2";
             //
             // rbtn_regist_user1
             //
             this.rbtn_regist_user1.Location = new System.Drawing.Point(154, 220);
             this.rbtn_regist_user1.Name = "rbtn_regist_user1";
             this.rbtn_regist_user1.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user1.Text = "Regist user1";
+            this.rbtn_regist_user1.Text = "登録者1";
             //
             // lbl_regist_user1
             //
             this.lbl_regist_user1.Location = new System.Drawing.Point(300, 220);
             this.lbl_regist_user1.Name = "lbl_regist_user1";
             this.lbl_regist_user1.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user1.Text = "Regist user1";
+            this.lbl_regist_user1.Text = "登録者1";
             //
             // btn_cancel
             //
@@ -194,7 +194,7 @@ namespace EvviZo
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
             this.btn_cancel.UseVisualStyleBackColor = true;
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // btn_ok
             //
@@ -202,7 +202,7 @@ namespace EvviZo
             this.btn_ok.Name = "btn_ok";
             this.btn_ok.Size = new System.Drawing.Size(100, 30);
             this.btn_ok.UseVisualStyleBackColor = true;
-            this.btn_ok.Text = "Ok";
+            this.btn_ok.Text = "OK";
             //
             // DialogDmRegist
             //

@@ -113,7 +113,7 @@ namespace EvviZo
 			this.btn_cust_pet.Name = "btn_cust_pet";
 			this.btn_cust_pet.Size = new System.Drawing.Size(100, 30);
 			this.btn_cust_pet.UseVisualStyleBackColor = true;
-			this.btn_cust_pet.Text = "Cust pet";
+			this.btn_cust_pet.Text = "新規";
 			//
 			// btn_pet
 			//
@@ -121,14 +121,14 @@ namespace EvviZo
 			this.btn_pet.Name = "btn_pet";
 			this.btn_pet.Size = new System.Drawing.Size(100, 30);
 			this.btn_pet.UseVisualStyleBackColor = true;
-			this.btn_pet.Text = "Pet";
+			this.btn_pet.Text = "ペット";
 			//
 			// lbl_msg1
 			//
 			this.lbl_msg1.Location = new System.Drawing.Point(472, 8);
 			this.lbl_msg1.Name = "lbl_msg1";
 			this.lbl_msg1.Size = new System.Drawing.Size(120, 20);
-			this.lbl_msg1.Text = "Msg1";
+			this.lbl_msg1.Text = "";
 			//
 			// Label2
 			//
@@ -148,7 +148,7 @@ namespace EvviZo
 			this.lbl_p2_warn_cust_no_digit.Location = new System.Drawing.Point(474, 44);
 			this.lbl_p2_warn_cust_no_digit.Name = "lbl_p2_warn_cust_no_digit";
 			this.lbl_p2_warn_cust_no_digit.Size = new System.Drawing.Size(120, 20);
-			this.lbl_p2_warn_cust_no_digit.Text = "P2 warn cust no digit";
+			this.lbl_p2_warn_cust_no_digit.Text = "顧客番号の桁数が違います";
 			//
 			// lbx_p2_blank_customer_no
 			//
@@ -169,7 +169,7 @@ namespace EvviZo
 			this.btn_rangesave.Name = "btn_rangesave";
 			this.btn_rangesave.Size = new System.Drawing.Size(100, 30);
 			this.btn_rangesave.UseVisualStyleBackColor = true;
-			this.btn_rangesave.Text = "Rangesave";
+			this.btn_rangesave.Text = "範囲保存";
 			//
 			// btn_searchagain
 			//
@@ -177,7 +177,7 @@ namespace EvviZo
 			this.btn_searchagain.Name = "btn_searchagain";
 			this.btn_searchagain.Size = new System.Drawing.Size(100, 30);
 			this.btn_searchagain.UseVisualStyleBackColor = true;
-			this.btn_searchagain.Text = "Searchagain";
+			this.btn_searchagain.Text = "再検索";
 			//
 			// tbx_p2_blank_no_start
 			//
@@ -198,7 +198,7 @@ namespace EvviZo
 			this.btn_p2_next_cust_no.Name = "btn_p2_next_cust_no";
 			this.btn_p2_next_cust_no.Size = new System.Drawing.Size(100, 30);
 			this.btn_p2_next_cust_no.UseVisualStyleBackColor = true;
-			this.btn_p2_next_cust_no.Text = "P2 next cust no";
+			this.btn_p2_next_cust_no.Text = "次の番号";
 			//
 			// tbx_p2_cust_no
 			//
@@ -211,7 +211,7 @@ namespace EvviZo
 			this.lbl_next_cust_no.Location = new System.Drawing.Point(764, 170);
 			this.lbl_next_cust_no.Name = "lbl_next_cust_no";
 			this.lbl_next_cust_no.Size = new System.Drawing.Size(120, 20);
-			this.lbl_next_cust_no.Text = "Next cust no";
+			this.lbl_next_cust_no.Text = "";
 			//
 			// Label9
 			//
@@ -225,7 +225,7 @@ namespace EvviZo
 			this.lbl_p3_warn_cust_no_notexist.Location = new System.Drawing.Point(134, 206);
 			this.lbl_p3_warn_cust_no_notexist.Name = "lbl_p3_warn_cust_no_notexist";
 			this.lbl_p3_warn_cust_no_notexist.Size = new System.Drawing.Size(120, 20);
-			this.lbl_p3_warn_cust_no_notexist.Text = "P3 warn cust no notexist";
+			this.lbl_p3_warn_cust_no_notexist.Text = "顧客番号が存在しません";
 			//
 			// Label4
 			//
@@ -263,21 +263,21 @@ namespace EvviZo
 			this.lbl_p3_cust_name.Location = new System.Drawing.Point(786, 235);
 			this.lbl_p3_cust_name.Name = "lbl_p3_cust_name";
 			this.lbl_p3_cust_name.Size = new System.Drawing.Size(120, 20);
-			this.lbl_p3_cust_name.Text = "P3 cust name";
+			this.lbl_p3_cust_name.Text = "";
 			//
 			// lbl_p2_warn_petnamesize
 			//
 			this.lbl_p2_warn_petnamesize.Location = new System.Drawing.Point(8, 281);
 			this.lbl_p2_warn_petnamesize.Name = "lbl_p2_warn_petnamesize";
 			this.lbl_p2_warn_petnamesize.Size = new System.Drawing.Size(120, 20);
-			this.lbl_p2_warn_petnamesize.Text = "P2 warn petnamesize";
+			this.lbl_p2_warn_petnamesize.Text = "ペット名が長すぎます";
 			//
 			// lbl_warn_custnamesize
 			//
 			this.lbl_warn_custnamesize.Location = new System.Drawing.Point(134, 281);
 			this.lbl_warn_custnamesize.Name = "lbl_warn_custnamesize";
 			this.lbl_warn_custnamesize.Size = new System.Drawing.Size(120, 20);
-			this.lbl_warn_custnamesize.Text = "Warn custnamesize";
+			this.lbl_warn_custnamesize.Text = "名前が長すぎます";
 			//
 			// tbx_p2_pet_name
 			//
@@ -311,7 +311,7 @@ namespace EvviZo
 			this.btn_p2_ok.Name = "btn_p2_ok";
 			this.btn_p2_ok.Size = new System.Drawing.Size(100, 30);
 			this.btn_p2_ok.UseVisualStyleBackColor = true;
-			this.btn_p2_ok.Text = "P2 ok";
+			this.btn_p2_ok.Text = "OK";
 			//
 			// btn_p2_cancel
 			//
@@ -319,7 +319,7 @@ namespace EvviZo
 			this.btn_p2_cancel.Name = "btn_p2_cancel";
 			this.btn_p2_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_p2_cancel.UseVisualStyleBackColor = true;
-			this.btn_p2_cancel.Text = "P2 cancel";
+			this.btn_p2_cancel.Text = "キャンセル";
 			//
 			// btn_dummy
 			//
@@ -327,7 +327,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(100, 30);
 			this.btn_dummy.UseVisualStyleBackColor = true;
-			this.btn_dummy.Text = "Dummy";
+			this.btn_dummy.Text = "";
 			//
 			// Label10
 			//
@@ -355,7 +355,7 @@ namespace EvviZo
 			this.btn_p2_pet_calender.Name = "btn_p2_pet_calender";
 			this.btn_p2_pet_calender.Size = new System.Drawing.Size(100, 30);
 			this.btn_p2_pet_calender.UseVisualStyleBackColor = true;
-			this.btn_p2_pet_calender.Text = "P2 pet calender";
+			this.btn_p2_pet_calender.Text = "カレンダー";
 			//
 			// tbx_p2_pet_age
 			//
@@ -434,7 +434,7 @@ namespace EvviZo
 			this.gbx_p2_pet.Location = new System.Drawing.Point(8, 467);
 			this.gbx_p2_pet.Name = "gbx_p2_pet";
 			this.gbx_p2_pet.Size = new System.Drawing.Size(460, 40);
-			this.gbx_p2_pet.Text = "P2 pet";
+			this.gbx_p2_pet.Text = "ペット";
 			//
 			// TabControl1
 			//
@@ -505,7 +505,7 @@ namespace EvviZo
 			this.btn_p3_ok.Name = "btn_p3_ok";
 			this.btn_p3_ok.Size = new System.Drawing.Size(100, 30);
 			this.btn_p3_ok.UseVisualStyleBackColor = true;
-			this.btn_p3_ok.Text = "P3 ok";
+			this.btn_p3_ok.Text = "OK";
 			//
 			// btn_p3_cancel
 			//
@@ -513,7 +513,7 @@ namespace EvviZo
 			this.btn_p3_cancel.Name = "btn_p3_cancel";
 			this.btn_p3_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_p3_cancel.UseVisualStyleBackColor = true;
-			this.btn_p3_cancel.Text = "P3 cancel";
+			this.btn_p3_cancel.Text = "キャンセル";
 			//
 			// btn_p3_pet_add
 			//
@@ -521,7 +521,7 @@ namespace EvviZo
 			this.btn_p3_pet_add.Name = "btn_p3_pet_add";
 			this.btn_p3_pet_add.Size = new System.Drawing.Size(100, 30);
 			this.btn_p3_pet_add.UseVisualStyleBackColor = true;
-			this.btn_p3_pet_add.Text = "P3 pet add";
+			this.btn_p3_pet_add.Text = "ペット追加";
 			//
 			// Label11
 			//

@@ -51,7 +51,7 @@ namespace EvviZo
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
             this.btn_cancel.UseVisualStyleBackColor = true;
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // btn_ok
             //
@@ -59,14 +59,14 @@ namespace EvviZo
             this.btn_ok.Name = "btn_ok";
             this.btn_ok.Size = new System.Drawing.Size(100, 30);
             this.btn_ok.UseVisualStyleBackColor = true;
-            this.btn_ok.Text = "Ok";
+            this.btn_ok.Text = "OK";
             //
             // gbx_p2_pet
             //
             this.gbx_p2_pet.Location = new System.Drawing.Point(8, 54);
             this.gbx_p2_pet.Name = "gbx_p2_pet";
             this.gbx_p2_pet.Size = new System.Drawing.Size(460, 40);
-            this.gbx_p2_pet.Text = "P2 pet";
+            this.gbx_p2_pet.Text = "ペット";
             //
             // tbx_pet_birthday
             //
@@ -80,7 +80,7 @@ namespace EvviZo
             this.btn_pet_calender.Name = "btn_pet_calender";
             this.btn_pet_calender.Size = new System.Drawing.Size(100, 30);
             this.btn_pet_calender.UseVisualStyleBackColor = true;
-            this.btn_pet_calender.Text = "Pet calender";
+            this.btn_pet_calender.Text = "カレンダー";
             //
             // tbx_p2_pet_age
             //
@@ -111,7 +111,7 @@ namespace EvviZo
             this.lbl_pet_warn.Location = new System.Drawing.Point(476, 100);
             this.lbl_pet_warn.Name = "lbl_pet_warn";
             this.lbl_pet_warn.Size = new System.Drawing.Size(120, 20);
-            this.lbl_pet_warn.Text = "Pet warn";
+            this.lbl_pet_warn.Text = "ペット名を入力してください";
             //
             // Label11
             //
@@ -174,7 +174,7 @@ namespace EvviZo
             this.lbl_cust_name.Location = new System.Drawing.Point(764, 129);
             this.lbl_cust_name.Name = "lbl_cust_name";
             this.lbl_cust_name.Size = new System.Drawing.Size(120, 20);
-            this.lbl_cust_name.Text = "Cust name";
+            this.lbl_cust_name.Text = "";
             //
             // Label4
             //
@@ -188,14 +188,14 @@ namespace EvviZo
             this.lbl_cust_no.Location = new System.Drawing.Point(134, 155);
             this.lbl_cust_no.Name = "lbl_cust_no";
             this.lbl_cust_no.Size = new System.Drawing.Size(120, 20);
-            this.lbl_cust_no.Text = "Cust no";
+            this.lbl_cust_no.Text = "";
             //
             // lbl_karte_no
             //
             this.lbl_karte_no.Location = new System.Drawing.Point(260, 155);
             this.lbl_karte_no.Name = "lbl_karte_no";
             this.lbl_karte_no.Size = new System.Drawing.Size(120, 20);
-            this.lbl_karte_no.Text = "Karte no";
+            this.lbl_karte_no.Text = "カルテ番号";
             //
             // Label2
             //

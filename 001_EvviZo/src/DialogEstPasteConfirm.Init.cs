@@ -94,7 +94,7 @@ namespace EvviZo
 			this.lbl_expire_date.Name = "lbl_expire_date";
 			this.lbl_expire_date.Size = new Size(120, 20);
 			this.lbl_expire_date.TabIndex = 6;
-			this.lbl_expire_date.Text = "expire_date";
+			this.lbl_expire_date.Text = "有効期限";
 			this.lbl_expire_date.AutoSize = false;
 			this.Controls.Add(this.lbl_expire_date);
 			//
@@ -104,7 +104,7 @@ namespace EvviZo
 			this.lbl_create_date.Name = "lbl_create_date";
 			this.lbl_create_date.Size = new Size(120, 20);
 			this.lbl_create_date.TabIndex = 7;
-			this.lbl_create_date.Text = "create_date";
+			this.lbl_create_date.Text = "作成日";
 			this.lbl_create_date.AutoSize = false;
 			this.Controls.Add(this.lbl_create_date);
 			//
@@ -114,7 +114,7 @@ namespace EvviZo
 			this.lbl_est_no.Name = "lbl_est_no";
 			this.lbl_est_no.Size = new Size(120, 20);
 			this.lbl_est_no.TabIndex = 8;
-			this.lbl_est_no.Text = "est_no";
+			this.lbl_est_no.Text = "見積番号";
 			this.lbl_est_no.AutoSize = false;
 			this.Controls.Add(this.lbl_est_no);
 			//
@@ -164,7 +164,7 @@ namespace EvviZo
 			this.lbl_msg1.Name = "lbl_msg1";
 			this.lbl_msg1.Size = new Size(120, 20);
 			this.lbl_msg1.TabIndex = 13;
-			this.lbl_msg1.Text = "msg1";
+			this.lbl_msg1.Text = "";
 			this.lbl_msg1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg1);
 			//
@@ -174,7 +174,7 @@ namespace EvviZo
 			this.lbl_msg2.Name = "lbl_msg2";
 			this.lbl_msg2.Size = new Size(120, 20);
 			this.lbl_msg2.TabIndex = 14;
-			this.lbl_msg2.Text = "msg2";
+			this.lbl_msg2.Text = "";
 			this.lbl_msg2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg2);
 			//

@@ -173,7 +173,7 @@ namespace EvviZo
 			// TabPage1
 			//
 			this.TabPage1.Name = "TabPage1";
-			this.TabPage1.Text = "TabPage1";
+			this.TabPage1.Text = "";
 			this.TabControl1.Controls.Add(this.TabPage1);
 			//
 			// Panel1
@@ -203,19 +203,19 @@ namespace EvviZo
 			// C1DockingTabPage1
 			//
 			this.C1DockingTabPage1.Name = "C1DockingTabPage1";
-			this.C1DockingTabPage1.Text = "C1DockingTabPage1";
+			this.C1DockingTabPage1.Text = "";
 			this.TabControl1.Controls.Add(this.C1DockingTabPage1);
 			//
 			// C1DockingTabPage2
 			//
 			this.C1DockingTabPage2.Name = "C1DockingTabPage2";
-			this.C1DockingTabPage2.Text = "C1DockingTabPage2";
+			this.C1DockingTabPage2.Text = "";
 			this.TabControl1.Controls.Add(this.C1DockingTabPage2);
 			//
 			// C1DockingTabPage3
 			//
 			this.C1DockingTabPage3.Name = "C1DockingTabPage3";
-			this.C1DockingTabPage3.Text = "C1DockingTabPage3";
+			this.C1DockingTabPage3.Text = "";
 			this.TabControl1.Controls.Add(this.C1DockingTabPage3);
 			//
 			// lbl_p1_title
@@ -224,14 +224,14 @@ namespace EvviZo
 			this.lbl_p1_title.Name = "lbl_p1_title";
 			this.lbl_p1_title.Size = new Size(120, 20);
 			this.lbl_p1_title.TabIndex = 4;
-			this.lbl_p1_title.Text = "p1_title";
+			this.lbl_p1_title.Text = "見積一覧";
 			this.lbl_p1_title.AutoSize = false;
 			this.Controls.Add(this.lbl_p1_title);
 			//
 			// TabPage2
 			//
 			this.TabPage2.Name = "TabPage2";
-			this.TabPage2.Text = "TabPage2";
+			this.TabPage2.Text = "";
 			this.TabControl1.Controls.Add(this.TabPage2);
 			//
 			// c1fg_p1_est_detail
@@ -266,7 +266,7 @@ namespace EvviZo
 			this.btn_p3_cancel.Name = "btn_p3_cancel";
 			this.btn_p3_cancel.Size = new Size(90, 28);
 			this.btn_p3_cancel.TabIndex = 8;
-			this.btn_p3_cancel.Text = "p3_cancel";
+			this.btn_p3_cancel.Text = "キャンセル";
 			this.btn_p3_cancel.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p3_cancel);
 			//
@@ -304,7 +304,7 @@ namespace EvviZo
 			this.lbl_p2_title.Name = "lbl_p2_title";
 			this.lbl_p2_title.Size = new Size(120, 20);
 			this.lbl_p2_title.TabIndex = 12;
-			this.lbl_p2_title.Text = "p2_title";
+			this.lbl_p2_title.Text = "見積書";
 			this.lbl_p2_title.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_title);
 			//
@@ -360,7 +360,7 @@ namespace EvviZo
 			this.btn_setspec.Name = "btn_setspec";
 			this.btn_setspec.Size = new Size(90, 28);
 			this.btn_setspec.TabIndex = 18;
-			this.btn_setspec.Text = "setspec";
+			this.btn_setspec.Text = "明細に反映";
 			this.btn_setspec.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_setspec);
 			//
@@ -394,7 +394,7 @@ namespace EvviZo
 			this.lbl_ryokin_disp_type.Name = "lbl_ryokin_disp_type";
 			this.lbl_ryokin_disp_type.Size = new Size(120, 20);
 			this.lbl_ryokin_disp_type.TabIndex = 22;
-			this.lbl_ryokin_disp_type.Text = "ryokin_disp_type";
+			this.lbl_ryokin_disp_type.Text = "料金表示";
 			this.lbl_ryokin_disp_type.AutoSize = false;
 			this.Controls.Add(this.lbl_ryokin_disp_type);
 			//
@@ -404,7 +404,7 @@ namespace EvviZo
 			this.btn_ryokin_disp_type.Name = "btn_ryokin_disp_type";
 			this.btn_ryokin_disp_type.Size = new Size(90, 28);
 			this.btn_ryokin_disp_type.TabIndex = 23;
-			this.btn_ryokin_disp_type.Text = "ryokin_disp_type";
+			this.btn_ryokin_disp_type.Text = "料金表示";
 			this.btn_ryokin_disp_type.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_ryokin_disp_type);
 			//
@@ -414,7 +414,7 @@ namespace EvviZo
 			this.rbtn_disp_both.Name = "rbtn_disp_both";
 			this.rbtn_disp_both.Size = new Size(150, 22);
 			this.rbtn_disp_both.TabIndex = 24;
-			this.rbtn_disp_both.Text = "disp_both";
+			this.rbtn_disp_both.Text = "両方";
 			this.rbtn_disp_both.AutoSize = false;
 			this.Controls.Add(this.rbtn_disp_both);
 			//
@@ -424,7 +424,7 @@ namespace EvviZo
 			this.rbtn_disp_supplement.Name = "rbtn_disp_supplement";
 			this.rbtn_disp_supplement.Size = new Size(150, 22);
 			this.rbtn_disp_supplement.TabIndex = 25;
-			this.rbtn_disp_supplement.Text = "disp_supplement";
+			this.rbtn_disp_supplement.Text = "補足";
 			this.rbtn_disp_supplement.AutoSize = false;
 			this.Controls.Add(this.rbtn_disp_supplement);
 			//
@@ -434,7 +434,7 @@ namespace EvviZo
 			this.rbtn_disp_normal.Name = "rbtn_disp_normal";
 			this.rbtn_disp_normal.Size = new Size(150, 22);
 			this.rbtn_disp_normal.TabIndex = 26;
-			this.rbtn_disp_normal.Text = "disp_normal";
+			this.rbtn_disp_normal.Text = "通常";
 			this.rbtn_disp_normal.AutoSize = false;
 			this.Controls.Add(this.rbtn_disp_normal);
 			//
@@ -460,7 +460,7 @@ namespace EvviZo
 			this.lbl_p2_est_total.Name = "lbl_p2_est_total";
 			this.lbl_p2_est_total.Size = new Size(120, 20);
 			this.lbl_p2_est_total.TabIndex = 29;
-			this.lbl_p2_est_total.Text = "p2_est_total";
+			this.lbl_p2_est_total.Text = "見積合計";
 			this.lbl_p2_est_total.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_est_total);
 			//
@@ -512,7 +512,7 @@ namespace EvviZo
 			this.btn_p2_est_change_discount.Name = "btn_p2_est_change_discount";
 			this.btn_p2_est_change_discount.Size = new Size(90, 28);
 			this.btn_p2_est_change_discount.TabIndex = 35;
-			this.btn_p2_est_change_discount.Text = "p2_est_change_discount";
+			this.btn_p2_est_change_discount.Text = "値引き変更";
 			this.btn_p2_est_change_discount.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p2_est_change_discount);
 			//
@@ -530,7 +530,7 @@ namespace EvviZo
 			this.lbl_p2_subtotal.Name = "lbl_p2_subtotal";
 			this.lbl_p2_subtotal.Size = new Size(120, 20);
 			this.lbl_p2_subtotal.TabIndex = 37;
-			this.lbl_p2_subtotal.Text = "p2_subtotal";
+			this.lbl_p2_subtotal.Text = "小計";
 			this.lbl_p2_subtotal.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_subtotal);
 			//
@@ -558,7 +558,7 @@ namespace EvviZo
 			this.lbl_detaillist_count.Name = "lbl_detaillist_count";
 			this.lbl_detaillist_count.Size = new Size(120, 20);
 			this.lbl_detaillist_count.TabIndex = 40;
-			this.lbl_detaillist_count.Text = "detaillist_count";
+			this.lbl_detaillist_count.Text = "";
 			this.lbl_detaillist_count.AutoSize = false;
 			this.Controls.Add(this.lbl_detaillist_count);
 			//
@@ -578,7 +578,7 @@ namespace EvviZo
 			this.btn_del_select.Name = "btn_del_select";
 			this.btn_del_select.Size = new Size(90, 28);
 			this.btn_del_select.TabIndex = 42;
-			this.btn_del_select.Text = "del_select";
+			this.btn_del_select.Text = "選択削除";
 			this.btn_del_select.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_del_select);
 			//
@@ -588,7 +588,7 @@ namespace EvviZo
 			this.btn_del_all.Name = "btn_del_all";
 			this.btn_del_all.Size = new Size(90, 28);
 			this.btn_del_all.TabIndex = 43;
-			this.btn_del_all.Text = "del_all";
+			this.btn_del_all.Text = "全削除";
 			this.btn_del_all.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_del_all);
 			//
@@ -651,7 +651,7 @@ namespace EvviZo
 			this.btn_p2_est_issue_date_calender.Name = "btn_p2_est_issue_date_calender";
 			this.btn_p2_est_issue_date_calender.Size = new Size(90, 28);
 			this.btn_p2_est_issue_date_calender.TabIndex = 50;
-			this.btn_p2_est_issue_date_calender.Text = "p2_est_issue_date_calender";
+			this.btn_p2_est_issue_date_calender.Text = "カレンダー";
 			this.btn_p2_est_issue_date_calender.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p2_est_issue_date_calender);
 			//
@@ -735,7 +735,7 @@ namespace EvviZo
 			this.dbtn_consult_category8.Name = "dbtn_consult_category8";
 			this.dbtn_consult_category8.Size = new Size(90, 28);
 			this.dbtn_consult_category8.TabIndex = 59;
-			this.dbtn_consult_category8.Text = "consult_category8";
+			this.dbtn_consult_category8.Text = "";
 			this.dbtn_consult_category8.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category8);
 			//
@@ -745,7 +745,7 @@ namespace EvviZo
 			this.dbtn_consult_category7.Name = "dbtn_consult_category7";
 			this.dbtn_consult_category7.Size = new Size(90, 28);
 			this.dbtn_consult_category7.TabIndex = 60;
-			this.dbtn_consult_category7.Text = "consult_category7";
+			this.dbtn_consult_category7.Text = "";
 			this.dbtn_consult_category7.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category7);
 			//
@@ -755,7 +755,7 @@ namespace EvviZo
 			this.dbtn_consult_category6.Name = "dbtn_consult_category6";
 			this.dbtn_consult_category6.Size = new Size(90, 28);
 			this.dbtn_consult_category6.TabIndex = 61;
-			this.dbtn_consult_category6.Text = "consult_category6";
+			this.dbtn_consult_category6.Text = "";
 			this.dbtn_consult_category6.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category6);
 			//
@@ -765,7 +765,7 @@ namespace EvviZo
 			this.dbtn_consult_category5.Name = "dbtn_consult_category5";
 			this.dbtn_consult_category5.Size = new Size(90, 28);
 			this.dbtn_consult_category5.TabIndex = 62;
-			this.dbtn_consult_category5.Text = "consult_category5";
+			this.dbtn_consult_category5.Text = "";
 			this.dbtn_consult_category5.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category5);
 			//
@@ -775,7 +775,7 @@ namespace EvviZo
 			this.dbtn_consult_category4.Name = "dbtn_consult_category4";
 			this.dbtn_consult_category4.Size = new Size(90, 28);
 			this.dbtn_consult_category4.TabIndex = 63;
-			this.dbtn_consult_category4.Text = "consult_category4";
+			this.dbtn_consult_category4.Text = "";
 			this.dbtn_consult_category4.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category4);
 			//
@@ -785,7 +785,7 @@ namespace EvviZo
 			this.dbtn_consult_category3.Name = "dbtn_consult_category3";
 			this.dbtn_consult_category3.Size = new Size(90, 28);
 			this.dbtn_consult_category3.TabIndex = 64;
-			this.dbtn_consult_category3.Text = "consult_category3";
+			this.dbtn_consult_category3.Text = "";
 			this.dbtn_consult_category3.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category3);
 			//
@@ -795,7 +795,7 @@ namespace EvviZo
 			this.dbtn_consult_category2.Name = "dbtn_consult_category2";
 			this.dbtn_consult_category2.Size = new Size(90, 28);
 			this.dbtn_consult_category2.TabIndex = 65;
-			this.dbtn_consult_category2.Text = "consult_category2";
+			this.dbtn_consult_category2.Text = "";
 			this.dbtn_consult_category2.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category2);
 			//
@@ -805,7 +805,7 @@ namespace EvviZo
 			this.dbtn_consult_category1.Name = "dbtn_consult_category1";
 			this.dbtn_consult_category1.Size = new Size(90, 28);
 			this.dbtn_consult_category1.TabIndex = 66;
-			this.dbtn_consult_category1.Text = "consult_category1";
+			this.dbtn_consult_category1.Text = "";
 			this.dbtn_consult_category1.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.dbtn_consult_category1);
 			//
@@ -815,7 +815,7 @@ namespace EvviZo
 			this.btn_p1_tab1_dummy.Name = "btn_p1_tab1_dummy";
 			this.btn_p1_tab1_dummy.Size = new Size(90, 28);
 			this.btn_p1_tab1_dummy.TabIndex = 67;
-			this.btn_p1_tab1_dummy.Text = "p1_tab1_dummy";
+			this.btn_p1_tab1_dummy.Text = "";
 			this.btn_p1_tab1_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_tab1_dummy);
 			//
@@ -825,7 +825,7 @@ namespace EvviZo
 			this.btn_p1_tab2_dummy.Name = "btn_p1_tab2_dummy";
 			this.btn_p1_tab2_dummy.Size = new Size(90, 28);
 			this.btn_p1_tab2_dummy.TabIndex = 68;
-			this.btn_p1_tab2_dummy.Text = "p1_tab2_dummy";
+			this.btn_p1_tab2_dummy.Text = "";
 			this.btn_p1_tab2_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_tab2_dummy);
 			//
@@ -835,7 +835,7 @@ namespace EvviZo
 			this.btn_p1_tab4_dummy.Name = "btn_p1_tab4_dummy";
 			this.btn_p1_tab4_dummy.Size = new Size(90, 28);
 			this.btn_p1_tab4_dummy.TabIndex = 69;
-			this.btn_p1_tab4_dummy.Text = "p1_tab4_dummy";
+			this.btn_p1_tab4_dummy.Text = "";
 			this.btn_p1_tab4_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_tab4_dummy);
 			//
@@ -845,7 +845,7 @@ namespace EvviZo
 			this.btn_p1_search.Name = "btn_p1_search";
 			this.btn_p1_search.Size = new Size(90, 28);
 			this.btn_p1_search.TabIndex = 70;
-			this.btn_p1_search.Text = "p1_search";
+			this.btn_p1_search.Text = "検索";
 			this.btn_p1_search.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_search);
 			//
@@ -863,7 +863,7 @@ namespace EvviZo
 			this.lbl_line.Name = "lbl_line";
 			this.lbl_line.Size = new Size(120, 20);
 			this.lbl_line.TabIndex = 72;
-			this.lbl_line.Text = "line";
+			this.lbl_line.Text = "";
 			this.lbl_line.AutoSize = false;
 			this.Controls.Add(this.lbl_line);
 			//
@@ -873,7 +873,7 @@ namespace EvviZo
 			this.rbtn_p1_search_cond_title.Name = "rbtn_p1_search_cond_title";
 			this.rbtn_p1_search_cond_title.Size = new Size(150, 22);
 			this.rbtn_p1_search_cond_title.TabIndex = 73;
-			this.rbtn_p1_search_cond_title.Text = "p1_search_cond_title";
+			this.rbtn_p1_search_cond_title.Text = "検索条件";
 			this.rbtn_p1_search_cond_title.AutoSize = false;
 			this.Controls.Add(this.rbtn_p1_search_cond_title);
 			//
@@ -883,7 +883,7 @@ namespace EvviZo
 			this.rbtn_p1_search_cond_est_no.Name = "rbtn_p1_search_cond_est_no";
 			this.rbtn_p1_search_cond_est_no.Size = new Size(150, 22);
 			this.rbtn_p1_search_cond_est_no.TabIndex = 74;
-			this.rbtn_p1_search_cond_est_no.Text = "p1_search_cond_est_no";
+			this.rbtn_p1_search_cond_est_no.Text = "見積番号";
 			this.rbtn_p1_search_cond_est_no.AutoSize = false;
 			this.Controls.Add(this.rbtn_p1_search_cond_est_no);
 			//
@@ -920,7 +920,7 @@ namespace EvviZo
 			this.btn_p1_est_print.Name = "btn_p1_est_print";
 			this.btn_p1_est_print.Size = new Size(90, 28);
 			this.btn_p1_est_print.TabIndex = 78;
-			this.btn_p1_est_print.Text = "p1_est_print";
+			this.btn_p1_est_print.Text = "印刷";
 			this.btn_p1_est_print.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_est_print);
 			//
@@ -930,7 +930,7 @@ namespace EvviZo
 			this.lbl_p1_info_edit_del_cap.Name = "lbl_p1_info_edit_del_cap";
 			this.lbl_p1_info_edit_del_cap.Size = new Size(120, 20);
 			this.lbl_p1_info_edit_del_cap.TabIndex = 79;
-			this.lbl_p1_info_edit_del_cap.Text = "p1_info_edit_del_cap";
+			this.lbl_p1_info_edit_del_cap.Text = "編集・削除";
 			this.lbl_p1_info_edit_del_cap.AutoSize = false;
 			this.Controls.Add(this.lbl_p1_info_edit_del_cap);
 			//
@@ -950,7 +950,7 @@ namespace EvviZo
 			this.btn_p1_est_del.Name = "btn_p1_est_del";
 			this.btn_p1_est_del.Size = new Size(90, 28);
 			this.btn_p1_est_del.TabIndex = 81;
-			this.btn_p1_est_del.Text = "p1_est_del";
+			this.btn_p1_est_del.Text = "削除";
 			this.btn_p1_est_del.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_est_del);
 			//
@@ -960,7 +960,7 @@ namespace EvviZo
 			this.btn_p1_est_edit.Name = "btn_p1_est_edit";
 			this.btn_p1_est_edit.Size = new Size(90, 28);
 			this.btn_p1_est_edit.TabIndex = 82;
-			this.btn_p1_est_edit.Text = "p1_est_edit";
+			this.btn_p1_est_edit.Text = "編集";
 			this.btn_p1_est_edit.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_est_edit);
 			//
@@ -970,7 +970,7 @@ namespace EvviZo
 			this.btn_p1_add_paste.Name = "btn_p1_add_paste";
 			this.btn_p1_add_paste.Size = new Size(90, 28);
 			this.btn_p1_add_paste.TabIndex = 83;
-			this.btn_p1_add_paste.Text = "p1_add_paste";
+			this.btn_p1_add_paste.Text = "貼り付けて作成";
 			this.btn_p1_add_paste.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_add_paste);
 			//
@@ -980,7 +980,7 @@ namespace EvviZo
 			this.btn_p1_add_new.Name = "btn_p1_add_new";
 			this.btn_p1_add_new.Size = new Size(90, 28);
 			this.btn_p1_add_new.TabIndex = 84;
-			this.btn_p1_add_new.Text = "p1_add_new";
+			this.btn_p1_add_new.Text = "新規作成";
 			this.btn_p1_add_new.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p1_add_new);
 			//
@@ -1010,7 +1010,7 @@ namespace EvviZo
 			this.lbl_p1_info_edit_del.Name = "lbl_p1_info_edit_del";
 			this.lbl_p1_info_edit_del.Size = new Size(120, 20);
 			this.lbl_p1_info_edit_del.TabIndex = 87;
-			this.lbl_p1_info_edit_del.Text = "p1_info_edit_del";
+			this.lbl_p1_info_edit_del.Text = "";
 			this.lbl_p1_info_edit_del.AutoSize = false;
 			this.Controls.Add(this.lbl_p1_info_edit_del);
 			//
@@ -1020,7 +1020,7 @@ namespace EvviZo
 			this.lbl_p1_info_new.Name = "lbl_p1_info_new";
 			this.lbl_p1_info_new.Size = new Size(120, 20);
 			this.lbl_p1_info_new.TabIndex = 88;
-			this.lbl_p1_info_new.Text = "p1_info_new";
+			this.lbl_p1_info_new.Text = "新規作成";
 			this.lbl_p1_info_new.AutoSize = false;
 			this.Controls.Add(this.lbl_p1_info_new);
 			//
@@ -1030,7 +1030,7 @@ namespace EvviZo
 			this.btn_p2_refresh_est.Name = "btn_p2_refresh_est";
 			this.btn_p2_refresh_est.Size = new Size(90, 28);
 			this.btn_p2_refresh_est.TabIndex = 89;
-			this.btn_p2_refresh_est.Text = "p2_refresh_est";
+			this.btn_p2_refresh_est.Text = "再計算";
 			this.btn_p2_refresh_est.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p2_refresh_est);
 			//
@@ -1040,7 +1040,7 @@ namespace EvviZo
 			this.lbl_p2_tax_cap.Name = "lbl_p2_tax_cap";
 			this.lbl_p2_tax_cap.Size = new Size(120, 20);
 			this.lbl_p2_tax_cap.TabIndex = 90;
-			this.lbl_p2_tax_cap.Text = "p2_tax_cap";
+			this.lbl_p2_tax_cap.Text = "消費税";
 			this.lbl_p2_tax_cap.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_tax_cap);
 			//
@@ -1050,7 +1050,7 @@ namespace EvviZo
 			this.lbl_p2_tax.Name = "lbl_p2_tax";
 			this.lbl_p2_tax.Size = new Size(120, 20);
 			this.lbl_p2_tax.TabIndex = 91;
-			this.lbl_p2_tax.Text = "p2_tax";
+			this.lbl_p2_tax.Text = "";
 			this.lbl_p2_tax.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_tax);
 			//
@@ -1068,7 +1068,7 @@ namespace EvviZo
 			this.btn_p2_today.Name = "btn_p2_today";
 			this.btn_p2_today.Size = new Size(90, 28);
 			this.btn_p2_today.TabIndex = 93;
-			this.btn_p2_today.Text = "p2_today";
+			this.btn_p2_today.Text = "今日";
 			this.btn_p2_today.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_p2_today);
 			//
@@ -1086,7 +1086,7 @@ namespace EvviZo
 			this.lbl_p2_ins_corp_name.Name = "lbl_p2_ins_corp_name";
 			this.lbl_p2_ins_corp_name.Size = new Size(120, 20);
 			this.lbl_p2_ins_corp_name.TabIndex = 95;
-			this.lbl_p2_ins_corp_name.Text = "p2_ins_corp_name";
+			this.lbl_p2_ins_corp_name.Text = "保険会社";
 			this.lbl_p2_ins_corp_name.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_ins_corp_name);
 			//
@@ -1106,7 +1106,7 @@ namespace EvviZo
 			this.lbl_DEBUG_tax_round.Name = "lbl_DEBUG_tax_round";
 			this.lbl_DEBUG_tax_round.Size = new Size(120, 20);
 			this.lbl_DEBUG_tax_round.TabIndex = 97;
-			this.lbl_DEBUG_tax_round.Text = "DEBUG_tax_round";
+			this.lbl_DEBUG_tax_round.Text = "";
 			this.lbl_DEBUG_tax_round.AutoSize = false;
 			this.Controls.Add(this.lbl_DEBUG_tax_round);
 			//
@@ -1116,7 +1116,7 @@ namespace EvviZo
 			this.lbl_DEBUG_tax_rate.Name = "lbl_DEBUG_tax_rate";
 			this.lbl_DEBUG_tax_rate.Size = new Size(120, 20);
 			this.lbl_DEBUG_tax_rate.TabIndex = 98;
-			this.lbl_DEBUG_tax_rate.Text = "DEBUG_tax_rate";
+			this.lbl_DEBUG_tax_rate.Text = "";
 			this.lbl_DEBUG_tax_rate.AutoSize = false;
 			this.Controls.Add(this.lbl_DEBUG_tax_rate);
 			//
@@ -1126,7 +1126,7 @@ namespace EvviZo
 			this.rbtn_p2_use_ins.Name = "rbtn_p2_use_ins";
 			this.rbtn_p2_use_ins.Size = new Size(150, 22);
 			this.rbtn_p2_use_ins.TabIndex = 99;
-			this.rbtn_p2_use_ins.Text = "p2_use_ins";
+			this.rbtn_p2_use_ins.Text = "保険を使う";
 			this.rbtn_p2_use_ins.AutoSize = false;
 			this.Controls.Add(this.rbtn_p2_use_ins);
 			//
@@ -1136,7 +1136,7 @@ namespace EvviZo
 			this.rbtn_p2_not_use_ins.Name = "rbtn_p2_not_use_ins";
 			this.rbtn_p2_not_use_ins.Size = new Size(150, 22);
 			this.rbtn_p2_not_use_ins.TabIndex = 100;
-			this.rbtn_p2_not_use_ins.Text = "p2_not_use_ins";
+			this.rbtn_p2_not_use_ins.Text = "保険を使わない";
 			this.rbtn_p2_not_use_ins.AutoSize = false;
 			this.Controls.Add(this.rbtn_p2_not_use_ins);
 			//
@@ -1146,7 +1146,7 @@ namespace EvviZo
 			this.lbl_DEBUG_tax_type.Name = "lbl_DEBUG_tax_type";
 			this.lbl_DEBUG_tax_type.Size = new Size(120, 20);
 			this.lbl_DEBUG_tax_type.TabIndex = 101;
-			this.lbl_DEBUG_tax_type.Text = "DEBUG_tax_type";
+			this.lbl_DEBUG_tax_type.Text = "";
 			this.lbl_DEBUG_tax_type.AutoSize = false;
 			this.Controls.Add(this.lbl_DEBUG_tax_type);
 			//
@@ -1166,7 +1166,7 @@ namespace EvviZo
 			this.lbl_DEBUG_ins_coverage_rate.Name = "lbl_DEBUG_ins_coverage_rate";
 			this.lbl_DEBUG_ins_coverage_rate.Size = new Size(120, 20);
 			this.lbl_DEBUG_ins_coverage_rate.TabIndex = 103;
-			this.lbl_DEBUG_ins_coverage_rate.Text = "DEBUG_ins_coverage_rate";
+			this.lbl_DEBUG_ins_coverage_rate.Text = "";
 			this.lbl_DEBUG_ins_coverage_rate.AutoSize = false;
 			this.Controls.Add(this.lbl_DEBUG_ins_coverage_rate);
 			//
@@ -1176,7 +1176,7 @@ namespace EvviZo
 			this.lbl_p2_ins_info1.Name = "lbl_p2_ins_info1";
 			this.lbl_p2_ins_info1.Size = new Size(120, 20);
 			this.lbl_p2_ins_info1.TabIndex = 104;
-			this.lbl_p2_ins_info1.Text = "p2_ins_info1";
+			this.lbl_p2_ins_info1.Text = "";
 			this.lbl_p2_ins_info1.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_ins_info1);
 			//
@@ -1186,7 +1186,7 @@ namespace EvviZo
 			this.cbx_p2_ins_op.Name = "cbx_p2_ins_op";
 			this.cbx_p2_ins_op.Size = new Size(150, 22);
 			this.cbx_p2_ins_op.TabIndex = 105;
-			this.cbx_p2_ins_op.Text = "p2_ins_op";
+			this.cbx_p2_ins_op.Text = "手術";
 			this.cbx_p2_ins_op.AutoSize = false;
 			this.Controls.Add(this.cbx_p2_ins_op);
 			//
@@ -1196,7 +1196,7 @@ namespace EvviZo
 			this.gbx_p2_ins.Name = "gbx_p2_ins";
 			this.gbx_p2_ins.Size = new Size(200, 70);
 			this.gbx_p2_ins.TabIndex = 106;
-			this.gbx_p2_ins.Text = "p2_ins";
+			this.gbx_p2_ins.Text = "保険";
 			this.Controls.Add(this.gbx_p2_ins);
 			//
 			// lbl_p2_ins_limitdate
@@ -1205,7 +1205,7 @@ namespace EvviZo
 			this.lbl_p2_ins_limitdate.Name = "lbl_p2_ins_limitdate";
 			this.lbl_p2_ins_limitdate.Size = new Size(120, 20);
 			this.lbl_p2_ins_limitdate.TabIndex = 107;
-			this.lbl_p2_ins_limitdate.Text = "p2_ins_limitdate";
+			this.lbl_p2_ins_limitdate.Text = "有効期限";
 			this.lbl_p2_ins_limitdate.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_ins_limitdate);
 			//
@@ -1225,7 +1225,7 @@ namespace EvviZo
 			this.lbl_p2_ins_no.Name = "lbl_p2_ins_no";
 			this.lbl_p2_ins_no.Size = new Size(120, 20);
 			this.lbl_p2_ins_no.TabIndex = 109;
-			this.lbl_p2_ins_no.Text = "p2_ins_no";
+			this.lbl_p2_ins_no.Text = "証券番号";
 			this.lbl_p2_ins_no.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_ins_no);
 			//
@@ -1289,7 +1289,7 @@ namespace EvviZo
 			this.lbl_p2_none_ins_msg.Name = "lbl_p2_none_ins_msg";
 			this.lbl_p2_none_ins_msg.Size = new Size(120, 20);
 			this.lbl_p2_none_ins_msg.TabIndex = 116;
-			this.lbl_p2_none_ins_msg.Text = "p2_none_ins_msg";
+			this.lbl_p2_none_ins_msg.Text = "保険の登録がありません";
 			this.lbl_p2_none_ins_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_none_ins_msg);
 			//
@@ -1307,7 +1307,7 @@ namespace EvviZo
 			this.rbtn_p2_ins_outpatient.Name = "rbtn_p2_ins_outpatient";
 			this.rbtn_p2_ins_outpatient.Size = new Size(150, 22);
 			this.rbtn_p2_ins_outpatient.TabIndex = 118;
-			this.rbtn_p2_ins_outpatient.Text = "p2_ins_outpatient";
+			this.rbtn_p2_ins_outpatient.Text = "通院";
 			this.rbtn_p2_ins_outpatient.AutoSize = false;
 			this.Controls.Add(this.rbtn_p2_ins_outpatient);
 			//
@@ -1317,7 +1317,7 @@ namespace EvviZo
 			this.rbtn_p2_ins_inpatient.Name = "rbtn_p2_ins_inpatient";
 			this.rbtn_p2_ins_inpatient.Size = new Size(150, 22);
 			this.rbtn_p2_ins_inpatient.TabIndex = 119;
-			this.rbtn_p2_ins_inpatient.Text = "p2_ins_inpatient";
+			this.rbtn_p2_ins_inpatient.Text = "入院";
 			this.rbtn_p2_ins_inpatient.AutoSize = false;
 			this.Controls.Add(this.rbtn_p2_ins_inpatient);
 			//
@@ -1343,7 +1343,7 @@ namespace EvviZo
 			this.lbl_p2_total.Name = "lbl_p2_total";
 			this.lbl_p2_total.Size = new Size(120, 20);
 			this.lbl_p2_total.TabIndex = 122;
-			this.lbl_p2_total.Text = "p2_total";
+			this.lbl_p2_total.Text = "合計";
 			this.lbl_p2_total.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_total);
 			//
@@ -1371,7 +1371,7 @@ namespace EvviZo
 			this.lbl_p2_inspayment.Name = "lbl_p2_inspayment";
 			this.lbl_p2_inspayment.Size = new Size(120, 20);
 			this.lbl_p2_inspayment.TabIndex = 125;
-			this.lbl_p2_inspayment.Text = "p2_inspayment";
+			this.lbl_p2_inspayment.Text = "保険支払額";
 			this.lbl_p2_inspayment.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_inspayment);
 			//
@@ -1391,7 +1391,7 @@ namespace EvviZo
 			this.lbl_p2_copayment.Name = "lbl_p2_copayment";
 			this.lbl_p2_copayment.Size = new Size(120, 20);
 			this.lbl_p2_copayment.TabIndex = 127;
-			this.lbl_p2_copayment.Text = "p2_copayment";
+			this.lbl_p2_copayment.Text = "自己負担額";
 			this.lbl_p2_copayment.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_copayment);
 			//
@@ -1411,7 +1411,7 @@ namespace EvviZo
 			this.lbl_p2_ins_info2.Name = "lbl_p2_ins_info2";
 			this.lbl_p2_ins_info2.Size = new Size(120, 20);
 			this.lbl_p2_ins_info2.TabIndex = 129;
-			this.lbl_p2_ins_info2.Text = "p2_ins_info2";
+			this.lbl_p2_ins_info2.Text = "";
 			this.lbl_p2_ins_info2.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_ins_info2);
 			//
@@ -1421,7 +1421,7 @@ namespace EvviZo
 			this.lbl_p2_disclaimer_warn1.Name = "lbl_p2_disclaimer_warn1";
 			this.lbl_p2_disclaimer_warn1.Size = new Size(120, 20);
 			this.lbl_p2_disclaimer_warn1.TabIndex = 130;
-			this.lbl_p2_disclaimer_warn1.Text = "p2_disclaimer_warn1";
+			this.lbl_p2_disclaimer_warn1.Text = "見積金額は目安です。";
 			this.lbl_p2_disclaimer_warn1.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_disclaimer_warn1);
 			//
@@ -1431,7 +1431,7 @@ namespace EvviZo
 			this.lbl_p2_disclaimer_warn2.Name = "lbl_p2_disclaimer_warn2";
 			this.lbl_p2_disclaimer_warn2.Size = new Size(120, 20);
 			this.lbl_p2_disclaimer_warn2.TabIndex = 131;
-			this.lbl_p2_disclaimer_warn2.Text = "p2_disclaimer_warn2";
+			this.lbl_p2_disclaimer_warn2.Text = "実際の金額とは異なる場合があります。";
 			this.lbl_p2_disclaimer_warn2.AutoSize = false;
 			this.Controls.Add(this.lbl_p2_disclaimer_warn2);
 			//

@@ -45,14 +45,14 @@ namespace EvviZo
 			this.btn_close.Name = "btn_close";
 			this.btn_close.Size = new System.Drawing.Size(100, 30);
 			this.btn_close.UseVisualStyleBackColor = true;
-			this.btn_close.Text = "Close";
+			this.btn_close.Text = "閉じる";
 			//
 			// cbx_disp_added
 			//
 			this.cbx_disp_added.Location = new System.Drawing.Point(114, 54);
 			this.cbx_disp_added.Name = "cbx_disp_added";
 			this.cbx_disp_added.Size = new System.Drawing.Size(140, 22);
-			this.cbx_disp_added.Text = "Disp added";
+			this.cbx_disp_added.Text = "追加済みを表示";
 			//
 			// Label2
 			//
@@ -73,14 +73,14 @@ namespace EvviZo
 			this.btn_calendar.Name = "btn_calendar";
 			this.btn_calendar.Size = new System.Drawing.Size(100, 30);
 			this.btn_calendar.UseVisualStyleBackColor = true;
-			this.btn_calendar.Text = "Calendar";
+			this.btn_calendar.Text = "カレンダー";
 			//
 			// lbl_date
 			//
 			this.lbl_date.Location = new System.Drawing.Point(8, 260);
 			this.lbl_date.Name = "lbl_date";
 			this.lbl_date.Size = new System.Drawing.Size(120, 20);
-			this.lbl_date.Text = "Date";
+			this.lbl_date.Text = "";
 			//
 			// c1fg_mail
 			//
@@ -100,7 +100,7 @@ namespace EvviZo
 			this.btn_today.Name = "btn_today";
 			this.btn_today.Size = new System.Drawing.Size(100, 30);
 			this.btn_today.UseVisualStyleBackColor = true;
-			this.btn_today.Text = "Today";
+			this.btn_today.Text = "今日";
 			//
 			// Label1
 			//

@@ -51,28 +51,28 @@ namespace EvviZo
 			this.lbl_karte_no.Location = new System.Drawing.Point(8, 8);
 			this.lbl_karte_no.Name = "lbl_karte_no";
 			this.lbl_karte_no.Size = new System.Drawing.Size(120, 20);
-			this.lbl_karte_no.Text = "Karte no";
+			this.lbl_karte_no.Text = "";
 			//
 			// lbl_cust_name
 			//
 			this.lbl_cust_name.Location = new System.Drawing.Point(134, 8);
 			this.lbl_cust_name.Name = "lbl_cust_name";
 			this.lbl_cust_name.Size = new System.Drawing.Size(120, 20);
-			this.lbl_cust_name.Text = "Cust name";
+			this.lbl_cust_name.Text = "";
 			//
 			// lbl_pet_name
 			//
 			this.lbl_pet_name.Location = new System.Drawing.Point(260, 8);
 			this.lbl_pet_name.Name = "lbl_pet_name";
 			this.lbl_pet_name.Size = new System.Drawing.Size(120, 20);
-			this.lbl_pet_name.Text = "Pet name";
+			this.lbl_pet_name.Text = "";
 			//
 			// lbl_pet_kind
 			//
 			this.lbl_pet_kind.Location = new System.Drawing.Point(386, 8);
 			this.lbl_pet_kind.Name = "lbl_pet_kind";
 			this.lbl_pet_kind.Size = new System.Drawing.Size(120, 20);
-			this.lbl_pet_kind.Text = "Pet kind";
+			this.lbl_pet_kind.Text = "";
 			//
 			// Label5
 			//
@@ -93,7 +93,7 @@ namespace EvviZo
 			this.btn_calendar_hosp.Name = "btn_calendar_hosp";
 			this.btn_calendar_hosp.Size = new System.Drawing.Size(100, 30);
 			this.btn_calendar_hosp.UseVisualStyleBackColor = true;
-			this.btn_calendar_hosp.Text = "Calendar hosp";
+			this.btn_calendar_hosp.Text = "カレンダー";
 			//
 			// Label6
 			//
@@ -114,7 +114,7 @@ namespace EvviZo
 			this.btn_calendar_discharge.Name = "btn_calendar_discharge";
 			this.btn_calendar_discharge.Size = new System.Drawing.Size(100, 30);
 			this.btn_calendar_discharge.UseVisualStyleBackColor = true;
-			this.btn_calendar_discharge.Text = "Calendar discharge";
+			this.btn_calendar_discharge.Text = "カレンダー";
 			//
 			// cbbx_hosp_type
 			//
@@ -181,14 +181,14 @@ namespace EvviZo
 			this.btn_add_deposits.Name = "btn_add_deposits";
 			this.btn_add_deposits.Size = new System.Drawing.Size(100, 30);
 			this.btn_add_deposits.UseVisualStyleBackColor = true;
-			this.btn_add_deposits.Text = "Add deposits";
+			this.btn_add_deposits.Text = "預り金追加";
 			//
 			// cbx_is_plan
 			//
 			this.cbx_is_plan.Location = new System.Drawing.Point(804, 80);
 			this.cbx_is_plan.Name = "cbx_is_plan";
 			this.cbx_is_plan.Size = new System.Drawing.Size(140, 22);
-			this.cbx_is_plan.Text = "Is plan";
+			this.cbx_is_plan.Text = "予定";
 			//
 			// btn_ok
 			//
@@ -196,7 +196,7 @@ namespace EvviZo
 			this.btn_ok.Name = "btn_ok";
 			this.btn_ok.Size = new System.Drawing.Size(100, 30);
 			this.btn_ok.UseVisualStyleBackColor = true;
-			this.btn_ok.Text = "Ok";
+			this.btn_ok.Text = "OK";
 			//
 			// btn_cancel
 			//
@@ -204,7 +204,7 @@ namespace EvviZo
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			this.btn_cancel.Text = "Cancel";
+			this.btn_cancel.Text = "キャンセル";
 			//
 			// Panel1
 			//
@@ -242,7 +242,7 @@ namespace EvviZo
 			this.btn_today.Name = "btn_today";
 			this.btn_today.Size = new System.Drawing.Size(100, 30);
 			this.btn_today.UseVisualStyleBackColor = true;
-			this.btn_today.Text = "Today";
+			this.btn_today.Text = "今日";
 			//
 			// cbbx_attending
 			//

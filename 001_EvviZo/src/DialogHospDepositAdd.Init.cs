@@ -32,7 +32,7 @@ namespace EvviZo
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			this.btn_cancel.Text = "Cancel";
+			this.btn_cancel.Text = "キャンセル";
 			//
 			// btn_ok
 			//
@@ -40,7 +40,7 @@ namespace EvviZo
 			this.btn_ok.Name = "btn_ok";
 			this.btn_ok.Size = new System.Drawing.Size(100, 30);
 			this.btn_ok.UseVisualStyleBackColor = true;
-			this.btn_ok.Text = "Ok";
+			this.btn_ok.Text = "OK";
 			//
 			// cbx1
 			//

@@ -63,7 +63,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(90, 28);
 			this.btn_dummy.TabIndex = 2;
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			this.btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_dummy);
 			//
@@ -73,7 +73,7 @@ namespace EvviZo
 			this.lbl_ins_subtotal_cap.Name = "lbl_ins_subtotal_cap";
 			this.lbl_ins_subtotal_cap.Size = new Size(120, 20);
 			this.lbl_ins_subtotal_cap.TabIndex = 3;
-			this.lbl_ins_subtotal_cap.Text = "ins_subtotal_cap";
+			this.lbl_ins_subtotal_cap.Text = "保険小計";
 			this.lbl_ins_subtotal_cap.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_subtotal_cap);
 			//
@@ -83,7 +83,7 @@ namespace EvviZo
 			this.lbl_ins_subtotal.Name = "lbl_ins_subtotal";
 			this.lbl_ins_subtotal.Size = new Size(120, 20);
 			this.lbl_ins_subtotal.TabIndex = 4;
-			this.lbl_ins_subtotal.Text = "ins_subtotal";
+			this.lbl_ins_subtotal.Text = "";
 			this.lbl_ins_subtotal.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_subtotal);
 			//
@@ -93,7 +93,7 @@ namespace EvviZo
 			this.lbl_warn_discount_distribute.Name = "lbl_warn_discount_distribute";
 			this.lbl_warn_discount_distribute.Size = new Size(120, 20);
 			this.lbl_warn_discount_distribute.TabIndex = 5;
-			this.lbl_warn_discount_distribute.Text = "warn_discount_distribute";
+			this.lbl_warn_discount_distribute.Text = "値引きを按分します";
 			this.lbl_warn_discount_distribute.AutoSize = false;
 			this.Controls.Add(this.lbl_warn_discount_distribute);
 			//
@@ -113,7 +113,7 @@ namespace EvviZo
 			this.lbl_disclaimer.Name = "lbl_disclaimer";
 			this.lbl_disclaimer.Size = new Size(120, 20);
 			this.lbl_disclaimer.TabIndex = 7;
-			this.lbl_disclaimer.Text = "disclaimer";
+			this.lbl_disclaimer.Text = "";
 			this.lbl_disclaimer.AutoSize = false;
 			this.Controls.Add(this.lbl_disclaimer);
 			//
@@ -123,7 +123,7 @@ namespace EvviZo
 			this.lbl_ins_discount.Name = "lbl_ins_discount";
 			this.lbl_ins_discount.Size = new Size(120, 20);
 			this.lbl_ins_discount.TabIndex = 8;
-			this.lbl_ins_discount.Text = "ins_discount";
+			this.lbl_ins_discount.Text = "";
 			this.lbl_ins_discount.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_discount);
 			//
@@ -143,7 +143,7 @@ namespace EvviZo
 			this.lbl_ins_total_cap.Name = "lbl_ins_total_cap";
 			this.lbl_ins_total_cap.Size = new Size(120, 20);
 			this.lbl_ins_total_cap.TabIndex = 10;
-			this.lbl_ins_total_cap.Text = "ins_total_cap";
+			this.lbl_ins_total_cap.Text = "保険合計";
 			this.lbl_ins_total_cap.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_total_cap);
 			//
@@ -153,7 +153,7 @@ namespace EvviZo
 			this.lbl_ins_total.Name = "lbl_ins_total";
 			this.lbl_ins_total.Size = new Size(120, 20);
 			this.lbl_ins_total.TabIndex = 11;
-			this.lbl_ins_total.Text = "ins_total";
+			this.lbl_ins_total.Text = "";
 			this.lbl_ins_total.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_total);
 			//
@@ -163,7 +163,7 @@ namespace EvviZo
 			this.lbl_cap_ins_payment.Name = "lbl_cap_ins_payment";
 			this.lbl_cap_ins_payment.Size = new Size(120, 20);
 			this.lbl_cap_ins_payment.TabIndex = 12;
-			this.lbl_cap_ins_payment.Text = "cap_ins_payment";
+			this.lbl_cap_ins_payment.Text = "保険支払額";
 			this.lbl_cap_ins_payment.AutoSize = false;
 			this.Controls.Add(this.lbl_cap_ins_payment);
 			//
@@ -183,7 +183,7 @@ namespace EvviZo
 			this.lbl_ins_payment.Name = "lbl_ins_payment";
 			this.lbl_ins_payment.Size = new Size(120, 20);
 			this.lbl_ins_payment.TabIndex = 14;
-			this.lbl_ins_payment.Text = "ins_payment";
+			this.lbl_ins_payment.Text = "";
 			this.lbl_ins_payment.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_payment);
 			//
@@ -306,7 +306,7 @@ namespace EvviZo
 			this.lbl_ins_pay_max.Name = "lbl_ins_pay_max";
 			this.lbl_ins_pay_max.Size = new Size(120, 20);
 			this.lbl_ins_pay_max.TabIndex = 27;
-			this.lbl_ins_pay_max.Text = "ins_pay_max";
+			this.lbl_ins_pay_max.Text = "";
 			this.lbl_ins_pay_max.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_pay_max);
 			//

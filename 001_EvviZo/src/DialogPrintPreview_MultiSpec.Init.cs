@@ -65,7 +65,7 @@ namespace EvviZo
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new Size(120, 20);
 			this.lbl_msg.TabIndex = 4;
-			this.lbl_msg.Text = "msg";
+			this.lbl_msg.Text = "";
 			this.lbl_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_msg);
 			//
@@ -75,7 +75,7 @@ namespace EvviZo
 			this.btn_preview_total.Name = "btn_preview_total";
 			this.btn_preview_total.Size = new Size(90, 28);
 			this.btn_preview_total.TabIndex = 5;
-			this.btn_preview_total.Text = "preview_total";
+			this.btn_preview_total.Text = "合計";
 			this.btn_preview_total.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_preview_total);
 			//

@@ -99,7 +99,7 @@ namespace EvviZo
 			this.gbx_msg.Name = "gbx_msg";
 			this.gbx_msg.Size = new Size(200, 70);
 			this.gbx_msg.TabIndex = 5;
-			this.gbx_msg.Text = "msg";
+			this.gbx_msg.Text = "";
 			this.Controls.Add(this.gbx_msg);
 			//
 			// lbl_msg
@@ -108,7 +108,7 @@ namespace EvviZo
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new Size(120, 20);
 			this.lbl_msg.TabIndex = 6;
-			this.lbl_msg.Text = "msg";
+			this.lbl_msg.Text = "";
 			this.lbl_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_msg);
 			//
@@ -127,7 +127,7 @@ namespace EvviZo
 			this.lbl_land.Name = "lbl_land";
 			this.lbl_land.Size = new Size(120, 20);
 			this.lbl_land.TabIndex = 8;
-			this.lbl_land.Text = "land";
+			this.lbl_land.Text = "";
 			this.lbl_land.AutoSize = false;
 			this.Controls.Add(this.lbl_land);
 			//
@@ -147,7 +147,7 @@ namespace EvviZo
 			this.lbl_paper_name.Name = "lbl_paper_name";
 			this.lbl_paper_name.Size = new Size(120, 20);
 			this.lbl_paper_name.TabIndex = 10;
-			this.lbl_paper_name.Text = "paper_name";
+			this.lbl_paper_name.Text = "";
 			this.lbl_paper_name.AutoSize = false;
 			this.Controls.Add(this.lbl_paper_name);
 			//
@@ -157,7 +157,7 @@ namespace EvviZo
 			this.lbl_prt_name.Name = "lbl_prt_name";
 			this.lbl_prt_name.Size = new Size(120, 20);
 			this.lbl_prt_name.TabIndex = 11;
-			this.lbl_prt_name.Text = "prt_name";
+			this.lbl_prt_name.Text = "";
 			this.lbl_prt_name.AutoSize = false;
 			this.Controls.Add(this.lbl_prt_name);
 			//
@@ -197,7 +197,7 @@ namespace EvviZo
 			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
 			this.lbl_msg_prtset_load.Size = new Size(120, 20);
 			this.lbl_msg_prtset_load.TabIndex = 15;
-			this.lbl_msg_prtset_load.Text = "msg_prtset_load";
+			this.lbl_msg_prtset_load.Text = "印刷設定を読み込んでいます";
 			this.lbl_msg_prtset_load.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_prtset_load);
 			//
@@ -207,7 +207,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(90, 28);
 			this.btn_dummy.TabIndex = 16;
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			this.btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_dummy);
 			//
@@ -217,7 +217,7 @@ namespace EvviZo
 			this.lbl_rotate.Name = "lbl_rotate";
 			this.lbl_rotate.Size = new Size(120, 20);
 			this.lbl_rotate.TabIndex = 17;
-			this.lbl_rotate.Text = "rotate";
+			this.lbl_rotate.Text = "回転";
 			this.lbl_rotate.AutoSize = false;
 			this.Controls.Add(this.lbl_rotate);
 			//
@@ -247,7 +247,7 @@ namespace EvviZo
 			this.lbl_msg_size.Name = "lbl_msg_size";
 			this.lbl_msg_size.Size = new Size(120, 20);
 			this.lbl_msg_size.TabIndex = 20;
-			this.lbl_msg_size.Text = "msg_size";
+			this.lbl_msg_size.Text = "";
 			this.lbl_msg_size.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_size);
 			//

@@ -70,7 +70,7 @@ namespace EvviZo
             this.btn_preview.Name = "btn_preview";
             this.btn_preview.Size = new System.Drawing.Size(100, 30);
             this.btn_preview.UseVisualStyleBackColor = true;
-            this.btn_preview.Text = "Preview";
+            this.btn_preview.Text = "プレビュー";
             //
             // btn_cancel
             //
@@ -78,7 +78,7 @@ namespace EvviZo
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
             this.btn_cancel.UseVisualStyleBackColor = true;
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // btn_print
             //
@@ -86,7 +86,7 @@ namespace EvviZo
             this.btn_print.Name = "btn_print";
             this.btn_print.Size = new System.Drawing.Size(100, 30);
             this.btn_print.UseVisualStyleBackColor = true;
-            this.btn_print.Text = "Print";
+            this.btn_print.Text = "印刷";
             //
             // pnl_est
             //
@@ -106,7 +106,7 @@ namespace EvviZo
             this.cbx_print_dupe.Location = new System.Drawing.Point(8, 100);
             this.cbx_print_dupe.Name = "cbx_print_dupe";
             this.cbx_print_dupe.Size = new System.Drawing.Size(140, 22);
-            this.cbx_print_dupe.Text = "Print dupe";
+            this.cbx_print_dupe.Text = "控えを印刷";
             //
             // pnl_print
             //
@@ -119,35 +119,35 @@ namespace EvviZo
             this.gbx_msg.Location = new System.Drawing.Point(8, 146);
             this.gbx_msg.Name = "gbx_msg";
             this.gbx_msg.Size = new System.Drawing.Size(460, 40);
-            this.gbx_msg.Text = "Msg";
+            this.gbx_msg.Text = "";
             //
             // lbl_msg
             //
             this.lbl_msg.Location = new System.Drawing.Point(474, 146);
             this.lbl_msg.Name = "lbl_msg";
             this.lbl_msg.Size = new System.Drawing.Size(120, 20);
-            this.lbl_msg.Text = "Msg";
+            this.lbl_msg.Text = "";
             //
             // gbx_prt_setting
             //
             this.gbx_prt_setting.Location = new System.Drawing.Point(8, 192);
             this.gbx_prt_setting.Name = "gbx_prt_setting";
             this.gbx_prt_setting.Size = new System.Drawing.Size(460, 40);
-            this.gbx_prt_setting.Text = "Prt setting";
+            this.gbx_prt_setting.Text = "印刷設定";
             //
             // lbl_msg_prtset_not_exist
             //
             this.lbl_msg_prtset_not_exist.Location = new System.Drawing.Point(474, 192);
             this.lbl_msg_prtset_not_exist.Name = "lbl_msg_prtset_not_exist";
             this.lbl_msg_prtset_not_exist.Size = new System.Drawing.Size(120, 20);
-            this.lbl_msg_prtset_not_exist.Text = "Msg prtset not exist";
+            this.lbl_msg_prtset_not_exist.Text = "印刷設定がありません";
             //
             // lbl_land
             //
             this.lbl_land.Location = new System.Drawing.Point(600, 192);
             this.lbl_land.Name = "lbl_land";
             this.lbl_land.Size = new System.Drawing.Size(120, 20);
-            this.lbl_land.Text = "Land";
+            this.lbl_land.Text = "";
             //
             // btn_prt_setting
             //
@@ -155,21 +155,21 @@ namespace EvviZo
             this.btn_prt_setting.Name = "btn_prt_setting";
             this.btn_prt_setting.Size = new System.Drawing.Size(100, 30);
             this.btn_prt_setting.UseVisualStyleBackColor = true;
-            this.btn_prt_setting.Text = "Prt setting";
+            this.btn_prt_setting.Text = "印刷設定";
             //
             // lbl_paper_name
             //
             this.lbl_paper_name.Location = new System.Drawing.Point(832, 192);
             this.lbl_paper_name.Name = "lbl_paper_name";
             this.lbl_paper_name.Size = new System.Drawing.Size(120, 20);
-            this.lbl_paper_name.Text = "Paper name";
+            this.lbl_paper_name.Text = "";
             //
             // lbl_prt_name
             //
             this.lbl_prt_name.Location = new System.Drawing.Point(8, 238);
             this.lbl_prt_name.Name = "lbl_prt_name";
             this.lbl_prt_name.Size = new System.Drawing.Size(120, 20);
-            this.lbl_prt_name.Text = "Prt name";
+            this.lbl_prt_name.Text = "";
             //
             // Label13
             //
@@ -197,7 +197,7 @@ namespace EvviZo
             this.lbl_msg_prtset_load.Location = new System.Drawing.Point(512, 238);
             this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
             this.lbl_msg_prtset_load.Size = new System.Drawing.Size(120, 20);
-            this.lbl_msg_prtset_load.Text = "Msg prtset load";
+            this.lbl_msg_prtset_load.Text = "印刷設定を読み込んでいます";
             //
             // btn_dummy
             //
@@ -205,14 +205,14 @@ namespace EvviZo
             this.btn_dummy.Name = "btn_dummy";
             this.btn_dummy.Size = new System.Drawing.Size(100, 30);
             this.btn_dummy.UseVisualStyleBackColor = true;
-            this.btn_dummy.Text = "Dummy";
+            this.btn_dummy.Text = "";
             //
             // lbl_msg_rsrv_date
             //
             this.lbl_msg_rsrv_date.Location = new System.Drawing.Point(744, 238);
             this.lbl_msg_rsrv_date.Name = "lbl_msg_rsrv_date";
             this.lbl_msg_rsrv_date.Size = new System.Drawing.Size(120, 20);
-            this.lbl_msg_rsrv_date.Text = "Msg rsrv date";
+            this.lbl_msg_rsrv_date.Text = "予約日を確認してください";
             //
             // pnl_range
             //
@@ -238,7 +238,7 @@ namespace EvviZo
             this.btn_range_enddate.Name = "btn_range_enddate";
             this.btn_range_enddate.Size = new System.Drawing.Size(100, 30);
             this.btn_range_enddate.UseVisualStyleBackColor = true;
-            this.btn_range_enddate.Text = "Range enddate";
+            this.btn_range_enddate.Text = "終了日";
             //
             // btn_range_begindate
             //
@@ -246,7 +246,7 @@ namespace EvviZo
             this.btn_range_begindate.Name = "btn_range_begindate";
             this.btn_range_begindate.Size = new System.Drawing.Size(100, 30);
             this.btn_range_begindate.UseVisualStyleBackColor = true;
-            this.btn_range_begindate.Text = "Range begindate";
+            this.btn_range_begindate.Text = "開始日";
             //
             // Label7
             //
@@ -260,35 +260,35 @@ namespace EvviZo
             this.rbtn_range.Location = new System.Drawing.Point(240, 320);
             this.rbtn_range.Name = "rbtn_range";
             this.rbtn_range.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_range.Text = "Range";
+            this.rbtn_range.Text = "範囲";
             //
             // rbtn_dispdata
             //
             this.rbtn_dispdata.Location = new System.Drawing.Point(386, 320);
             this.rbtn_dispdata.Name = "rbtn_dispdata";
             this.rbtn_dispdata.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_dispdata.Text = "Dispdata";
+            this.rbtn_dispdata.Text = "表示";
             //
             // cbx_pagebreak
             //
             this.cbx_pagebreak.Location = new System.Drawing.Point(532, 320);
             this.cbx_pagebreak.Name = "cbx_pagebreak";
             this.cbx_pagebreak.Size = new System.Drawing.Size(140, 22);
-            this.cbx_pagebreak.Text = "Pagebreak";
+            this.cbx_pagebreak.Text = "改ページ";
             //
             // lbl_info_range
             //
             this.lbl_info_range.Location = new System.Drawing.Point(678, 320);
             this.lbl_info_range.Name = "lbl_info_range";
             this.lbl_info_range.Size = new System.Drawing.Size(120, 20);
-            this.lbl_info_range.Text = "Info range";
+            this.lbl_info_range.Text = "";
             //
             // lbl_thismonth_enddate
             //
             this.lbl_thismonth_enddate.Location = new System.Drawing.Point(804, 320);
             this.lbl_thismonth_enddate.Name = "lbl_thismonth_enddate";
             this.lbl_thismonth_enddate.Size = new System.Drawing.Size(120, 20);
-            this.lbl_thismonth_enddate.Text = "Thismonth enddate";
+            this.lbl_thismonth_enddate.Text = "";
             //
             // Label6
             //
@@ -302,14 +302,14 @@ namespace EvviZo
             this.lbl_thismonth_begindate.Location = new System.Drawing.Point(134, 356);
             this.lbl_thismonth_begindate.Name = "lbl_thismonth_begindate";
             this.lbl_thismonth_begindate.Size = new System.Drawing.Size(120, 20);
-            this.lbl_thismonth_begindate.Text = "Thismonth begindate";
+            this.lbl_thismonth_begindate.Text = "";
             //
             // rbtn_thismonth
             //
             this.rbtn_thismonth.Location = new System.Drawing.Point(260, 356);
             this.rbtn_thismonth.Name = "rbtn_thismonth";
             this.rbtn_thismonth.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_thismonth.Text = "Thismonth";
+            this.rbtn_thismonth.Text = "今月";
             //
             // DialogPrintSettingReserve
             //

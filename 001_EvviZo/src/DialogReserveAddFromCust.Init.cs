@@ -74,7 +74,7 @@ namespace EvviZo
 			this.lbl_warn_time.Location = new System.Drawing.Point(720, 8);
 			this.lbl_warn_time.Name = "lbl_warn_time";
 			this.lbl_warn_time.Size = new System.Drawing.Size(120, 20);
-			this.lbl_warn_time.Text = "Warn time";
+			this.lbl_warn_time.Text = "時間を確認してください";
 			//
 			// c1cbbx_lbl_color
 			//
@@ -114,7 +114,7 @@ namespace EvviZo
 			this.lbl_date.Location = new System.Drawing.Point(698, 214);
 			this.lbl_date.Name = "lbl_date";
 			this.lbl_date.Size = new System.Drawing.Size(120, 20);
-			this.lbl_date.Text = "Date";
+			this.lbl_date.Text = "";
 			//
 			// Label3
 			//
@@ -161,14 +161,14 @@ namespace EvviZo
 			this.lbl_custname_fam.Location = new System.Drawing.Point(698, 243);
 			this.lbl_custname_fam.Name = "lbl_custname_fam";
 			this.lbl_custname_fam.Size = new System.Drawing.Size(120, 20);
-			this.lbl_custname_fam.Text = "Custname fam";
+			this.lbl_custname_fam.Text = "";
 			//
 			// lbl_petname
 			//
 			this.lbl_petname.Location = new System.Drawing.Point(824, 243);
 			this.lbl_petname.Name = "lbl_petname";
 			this.lbl_petname.Size = new System.Drawing.Size(120, 20);
-			this.lbl_petname.Text = "Petname";
+			this.lbl_petname.Text = "";
 			//
 			// Panel1
 			//
@@ -182,7 +182,7 @@ namespace EvviZo
 			this.btn_close.Name = "btn_close";
 			this.btn_close.Size = new System.Drawing.Size(100, 30);
 			this.btn_close.UseVisualStyleBackColor = true;
-			this.btn_close.Text = "Close";
+			this.btn_close.Text = "閉じる";
 			//
 			// btn_regist
 			//
@@ -190,7 +190,7 @@ namespace EvviZo
 			this.btn_regist.Name = "btn_regist";
 			this.btn_regist.Size = new System.Drawing.Size(100, 30);
 			this.btn_regist.UseVisualStyleBackColor = true;
-			this.btn_regist.Text = "Regist";
+			this.btn_regist.Text = "登録";
 			//
 			// ImageList1
 			//
@@ -206,7 +206,7 @@ namespace EvviZo
 			this.lbl_custname_fst.Location = new System.Drawing.Point(474, 318);
 			this.lbl_custname_fst.Name = "lbl_custname_fst";
 			this.lbl_custname_fst.Size = new System.Drawing.Size(120, 20);
-			this.lbl_custname_fst.Text = "Custname fst";
+			this.lbl_custname_fst.Text = "";
 			//
 			// Label6
 			//
@@ -267,7 +267,7 @@ namespace EvviZo
 			this.lbl_p2_title.Location = new System.Drawing.Point(8, 690);
 			this.lbl_p2_title.Name = "lbl_p2_title";
 			this.lbl_p2_title.Size = new System.Drawing.Size(120, 20);
-			this.lbl_p2_title.Text = "P2 title";
+			this.lbl_p2_title.Text = "";
 			//
 			// Label14
 			//
@@ -281,7 +281,7 @@ namespace EvviZo
 			this.cbx_p2_disp_old_data.Location = new System.Drawing.Point(260, 690);
 			this.cbx_p2_disp_old_data.Name = "cbx_p2_disp_old_data";
 			this.cbx_p2_disp_old_data.Size = new System.Drawing.Size(140, 22);
-			this.cbx_p2_disp_old_data.Text = "P2 disp old data";
+			this.cbx_p2_disp_old_data.Text = "過去のデータを表示";
 			//
 			// cbbx_time_minute
 			//

@@ -52,7 +52,7 @@ namespace EvviZo
 			this.lbl_date.Location = new System.Drawing.Point(8, 8);
 			this.lbl_date.Name = "lbl_date";
 			this.lbl_date.Size = new System.Drawing.Size(120, 20);
-			this.lbl_date.Text = "Date";
+			this.lbl_date.Text = "";
 			//
 			// Label1
 			//
@@ -148,7 +148,7 @@ namespace EvviZo
 			this.btn_edit.Name = "btn_edit";
 			this.btn_edit.Size = new System.Drawing.Size(100, 30);
 			this.btn_edit.UseVisualStyleBackColor = true;
-			this.btn_edit.Text = "Edit";
+			this.btn_edit.Text = "編集";
 			//
 			// btn_register
 			//
@@ -156,7 +156,7 @@ namespace EvviZo
 			this.btn_register.Name = "btn_register";
 			this.btn_register.Size = new System.Drawing.Size(100, 30);
 			this.btn_register.UseVisualStyleBackColor = true;
-			this.btn_register.Text = "Register";
+			this.btn_register.Text = "登録";
 			//
 			// btn_cancel
 			//
@@ -164,7 +164,7 @@ namespace EvviZo
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(100, 30);
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			this.btn_cancel.Text = "Cancel";
+			this.btn_cancel.Text = "キャンセル";
 			//
 			// c1cbbx_lbl_color
 			//
@@ -178,7 +178,7 @@ namespace EvviZo
 			this.btn_register_and_move.Name = "btn_register_and_move";
 			this.btn_register_and_move.Size = new System.Drawing.Size(100, 30);
 			this.btn_register_and_move.UseVisualStyleBackColor = true;
-			this.btn_register_and_move.Text = "Register and move";
+			this.btn_register_and_move.Text = "登録して移動";
 			//
 			// cbbx_reason_subject
 			//
@@ -199,7 +199,7 @@ namespace EvviZo
 			this.btn_today.Name = "btn_today";
 			this.btn_today.Size = new System.Drawing.Size(100, 30);
 			this.btn_today.UseVisualStyleBackColor = true;
-			this.btn_today.Text = "Today";
+			this.btn_today.Text = "今日";
 			//
 			// tbx_date
 			//
@@ -213,7 +213,7 @@ namespace EvviZo
 			this.btn_date_calendar.Name = "btn_date_calendar";
 			this.btn_date_calendar.Size = new System.Drawing.Size(100, 30);
 			this.btn_date_calendar.UseVisualStyleBackColor = true;
-			this.btn_date_calendar.Text = "Date calendar";
+			this.btn_date_calendar.Text = "カレンダー";
 			//
 			// Panel2
 			//
@@ -227,7 +227,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(100, 30);
 			this.btn_dummy.UseVisualStyleBackColor = true;
-			this.btn_dummy.Text = "Dummy";
+			this.btn_dummy.Text = "";
 			//
 			// cbbx_time_hour
 			//
@@ -240,7 +240,7 @@ namespace EvviZo
 			this.lbl_warn_time.Location = new System.Drawing.Point(736, 138);
 			this.lbl_warn_time.Name = "lbl_warn_time";
 			this.lbl_warn_time.Size = new System.Drawing.Size(120, 20);
-			this.lbl_warn_time.Text = "Warn time";
+			this.lbl_warn_time.Text = "";
 			//
 			// cbbx_time_minute
 			//
@@ -260,7 +260,7 @@ namespace EvviZo
 			this.cbx_reminder.Location = new System.Drawing.Point(290, 184);
 			this.cbx_reminder.Name = "cbx_reminder";
 			this.cbx_reminder.Size = new System.Drawing.Size(140, 22);
-			this.cbx_reminder.Text = "Reminder";
+			this.cbx_reminder.Text = "リマインダー";
 			//
 			// pnl_reserve_time
 			//
@@ -273,7 +273,7 @@ namespace EvviZo
 			this.lbl_reminder_info.Location = new System.Drawing.Point(8, 230);
 			this.lbl_reminder_info.Name = "lbl_reminder_info";
 			this.lbl_reminder_info.Size = new System.Drawing.Size(120, 20);
-			this.lbl_reminder_info.Text = "Reminder info";
+			this.lbl_reminder_info.Text = "";
 			//
 			// DialogReserveRegistEdit
 			//

@@ -58,7 +58,7 @@ namespace EvviZo
 			this.rbtn_disp_both.Name = "rbtn_disp_both";
 			this.rbtn_disp_both.Size = new Size(150, 22);
 			this.rbtn_disp_both.TabIndex = 3;
-			this.rbtn_disp_both.Text = "disp_both";
+			this.rbtn_disp_both.Text = "両方";
 			this.rbtn_disp_both.AutoSize = false;
 			this.Controls.Add(this.rbtn_disp_both);
 			//
@@ -68,7 +68,7 @@ namespace EvviZo
 			this.rbtn_disp_supplement.Name = "rbtn_disp_supplement";
 			this.rbtn_disp_supplement.Size = new Size(150, 22);
 			this.rbtn_disp_supplement.TabIndex = 4;
-			this.rbtn_disp_supplement.Text = "disp_supplement";
+			this.rbtn_disp_supplement.Text = "補足";
 			this.rbtn_disp_supplement.AutoSize = false;
 			this.Controls.Add(this.rbtn_disp_supplement);
 			//
@@ -78,7 +78,7 @@ namespace EvviZo
 			this.rbtn_disp_normal.Name = "rbtn_disp_normal";
 			this.rbtn_disp_normal.Size = new Size(150, 22);
 			this.rbtn_disp_normal.TabIndex = 5;
-			this.rbtn_disp_normal.Text = "disp_normal";
+			this.rbtn_disp_normal.Text = "通常";
 			this.rbtn_disp_normal.AutoSize = false;
 			this.Controls.Add(this.rbtn_disp_normal);
 			//
@@ -97,7 +97,7 @@ namespace EvviZo
 			this.cbx_is_disp_tooltip.Name = "cbx_is_disp_tooltip";
 			this.cbx_is_disp_tooltip.Size = new Size(150, 22);
 			this.cbx_is_disp_tooltip.TabIndex = 7;
-			this.cbx_is_disp_tooltip.Text = "is_disp_tooltip";
+			this.cbx_is_disp_tooltip.Text = "ツールチップを表示";
 			this.cbx_is_disp_tooltip.AutoSize = false;
 			this.Controls.Add(this.cbx_is_disp_tooltip);
 			//

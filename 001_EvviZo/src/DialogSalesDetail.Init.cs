@@ -60,7 +60,7 @@ namespace EvviZo
 			this.cap_execlude_date.Name = "cap_execlude_date";
 			this.cap_execlude_date.Size = new Size(120, 20);
 			this.cap_execlude_date.TabIndex = 1;
-			this.cap_execlude_date.Text = "cap_execlude_date";
+			this.cap_execlude_date.Text = "除外日";
 			this.cap_execlude_date.AutoSize = false;
 			this.Controls.Add(this.cap_execlude_date);
 			//
@@ -70,7 +70,7 @@ namespace EvviZo
 			this.cap_execlude_comment.Name = "cap_execlude_comment";
 			this.cap_execlude_comment.Size = new Size(120, 20);
 			this.cap_execlude_comment.TabIndex = 2;
-			this.cap_execlude_comment.Text = "cap_execlude_comment";
+			this.cap_execlude_comment.Text = "除外理由";
 			this.cap_execlude_comment.AutoSize = false;
 			this.Controls.Add(this.cap_execlude_comment);
 			//
@@ -90,7 +90,7 @@ namespace EvviZo
 			this.lbl_karte_no.Name = "lbl_karte_no";
 			this.lbl_karte_no.Size = new Size(120, 20);
 			this.lbl_karte_no.TabIndex = 4;
-			this.lbl_karte_no.Text = "karte_no";
+			this.lbl_karte_no.Text = "カルテ番号";
 			this.lbl_karte_no.AutoSize = false;
 			this.Controls.Add(this.lbl_karte_no);
 			//
@@ -120,7 +120,7 @@ namespace EvviZo
 			this.lbl_custname.Name = "lbl_custname";
 			this.lbl_custname.Size = new Size(120, 20);
 			this.lbl_custname.TabIndex = 7;
-			this.lbl_custname.Text = "custname";
+			this.lbl_custname.Text = "";
 			this.lbl_custname.AutoSize = false;
 			this.Controls.Add(this.lbl_custname);
 			//
@@ -130,7 +130,7 @@ namespace EvviZo
 			this.lbl_sales_date.Name = "lbl_sales_date";
 			this.lbl_sales_date.Size = new Size(120, 20);
 			this.lbl_sales_date.TabIndex = 8;
-			this.lbl_sales_date.Text = "sales_date";
+			this.lbl_sales_date.Text = "売上日";
 			this.lbl_sales_date.AutoSize = false;
 			this.Controls.Add(this.lbl_sales_date);
 			//
@@ -150,7 +150,7 @@ namespace EvviZo
 			this.lbl_create_date.Name = "lbl_create_date";
 			this.lbl_create_date.Size = new Size(120, 20);
 			this.lbl_create_date.TabIndex = 10;
-			this.lbl_create_date.Text = "create_date";
+			this.lbl_create_date.Text = "作成日";
 			this.lbl_create_date.AutoSize = false;
 			this.Controls.Add(this.lbl_create_date);
 			//
@@ -160,7 +160,7 @@ namespace EvviZo
 			this.lbl_execlude_date.Name = "lbl_execlude_date";
 			this.lbl_execlude_date.Size = new Size(120, 20);
 			this.lbl_execlude_date.TabIndex = 11;
-			this.lbl_execlude_date.Text = "execlude_date";
+			this.lbl_execlude_date.Text = "除外日";
 			this.lbl_execlude_date.AutoSize = false;
 			this.Controls.Add(this.lbl_execlude_date);
 			//
@@ -170,7 +170,7 @@ namespace EvviZo
 			this.lbl_pt.Name = "lbl_pt";
 			this.lbl_pt.Size = new Size(120, 20);
 			this.lbl_pt.TabIndex = 12;
-			this.lbl_pt.Text = "pt";
+			this.lbl_pt.Text = "ポイント";
 			this.lbl_pt.AutoSize = false;
 			this.Controls.Add(this.lbl_pt);
 			//
@@ -218,7 +218,7 @@ namespace EvviZo
 			this.lbl_execlude_comment.Name = "lbl_execlude_comment";
 			this.lbl_execlude_comment.Size = new Size(120, 20);
 			this.lbl_execlude_comment.TabIndex = 17;
-			this.lbl_execlude_comment.Text = "execlude_comment";
+			this.lbl_execlude_comment.Text = "除外理由";
 			this.lbl_execlude_comment.AutoSize = false;
 			this.Controls.Add(this.lbl_execlude_comment);
 			//
@@ -258,7 +258,7 @@ namespace EvviZo
 			this.lbl_ins_name.Name = "lbl_ins_name";
 			this.lbl_ins_name.Size = new Size(120, 20);
 			this.lbl_ins_name.TabIndex = 21;
-			this.lbl_ins_name.Text = "ins_name";
+			this.lbl_ins_name.Text = "保険名";
 			this.lbl_ins_name.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_name);
 			//
@@ -268,7 +268,7 @@ namespace EvviZo
 			this.lbl_ins_plan.Name = "lbl_ins_plan";
 			this.lbl_ins_plan.Size = new Size(120, 20);
 			this.lbl_ins_plan.TabIndex = 22;
-			this.lbl_ins_plan.Text = "ins_plan";
+			this.lbl_ins_plan.Text = "保険プラン";
 			this.lbl_ins_plan.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_plan);
 			//
@@ -288,7 +288,7 @@ namespace EvviZo
 			this.lbl_ins_approval_no.Name = "lbl_ins_approval_no";
 			this.lbl_ins_approval_no.Size = new Size(120, 20);
 			this.lbl_ins_approval_no.TabIndex = 24;
-			this.lbl_ins_approval_no.Text = "ins_approval_no";
+			this.lbl_ins_approval_no.Text = "承認番号";
 			this.lbl_ins_approval_no.AutoSize = false;
 			this.Controls.Add(this.lbl_ins_approval_no);
 			//
@@ -298,7 +298,7 @@ namespace EvviZo
 			this.btn_undo_exclude.Name = "btn_undo_exclude";
 			this.btn_undo_exclude.Size = new Size(90, 28);
 			this.btn_undo_exclude.TabIndex = 25;
-			this.btn_undo_exclude.Text = "undo_exclude";
+			this.btn_undo_exclude.Text = "除外を戻す";
 			this.btn_undo_exclude.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_undo_exclude);
 			//

@@ -94,7 +94,7 @@ namespace EvviZo
 			this.lbl_msg_unpaid2.Name = "lbl_msg_unpaid2";
 			this.lbl_msg_unpaid2.Size = new Size(120, 20);
 			this.lbl_msg_unpaid2.TabIndex = 3;
-			this.lbl_msg_unpaid2.Text = "msg_unpaid2";
+			this.lbl_msg_unpaid2.Text = "未収金があります。";
 			this.lbl_msg_unpaid2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_unpaid2);
 			//
@@ -104,7 +104,7 @@ namespace EvviZo
 			this.lbl_msg_unpaid1.Name = "lbl_msg_unpaid1";
 			this.lbl_msg_unpaid1.Size = new Size(120, 20);
 			this.lbl_msg_unpaid1.TabIndex = 4;
-			this.lbl_msg_unpaid1.Text = "msg_unpaid1";
+			this.lbl_msg_unpaid1.Text = "";
 			this.lbl_msg_unpaid1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_unpaid1);
 			//
@@ -132,7 +132,7 @@ namespace EvviZo
 			this.lbl_msg_ins2.Name = "lbl_msg_ins2";
 			this.lbl_msg_ins2.Size = new Size(120, 20);
 			this.lbl_msg_ins2.TabIndex = 7;
-			this.lbl_msg_ins2.Text = "msg_ins2";
+			this.lbl_msg_ins2.Text = "保険を適用します。";
 			this.lbl_msg_ins2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_ins2);
 			//
@@ -142,7 +142,7 @@ namespace EvviZo
 			this.lbl_msg_ins1.Name = "lbl_msg_ins1";
 			this.lbl_msg_ins1.Size = new Size(120, 20);
 			this.lbl_msg_ins1.TabIndex = 8;
-			this.lbl_msg_ins1.Text = "msg_ins1";
+			this.lbl_msg_ins1.Text = "";
 			this.lbl_msg_ins1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_ins1);
 			//
@@ -197,7 +197,7 @@ namespace EvviZo
 			this.lbl_pt_total_op_symbol.Name = "lbl_pt_total_op_symbol";
 			this.lbl_pt_total_op_symbol.Size = new Size(120, 20);
 			this.lbl_pt_total_op_symbol.TabIndex = 14;
-			this.lbl_pt_total_op_symbol.Text = "pt_total_op_symbol";
+			this.lbl_pt_total_op_symbol.Text = "";
 			this.lbl_pt_total_op_symbol.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_total_op_symbol);
 			//
@@ -207,7 +207,7 @@ namespace EvviZo
 			this.lbl_pt_total_val.Name = "lbl_pt_total_val";
 			this.lbl_pt_total_val.Size = new Size(120, 20);
 			this.lbl_pt_total_val.TabIndex = 15;
-			this.lbl_pt_total_val.Text = "pt_total_val";
+			this.lbl_pt_total_val.Text = "";
 			this.lbl_pt_total_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_total_val);
 			//
@@ -245,7 +245,7 @@ namespace EvviZo
 			this.lbl_pt_use_val.Name = "lbl_pt_use_val";
 			this.lbl_pt_use_val.Size = new Size(120, 20);
 			this.lbl_pt_use_val.TabIndex = 19;
-			this.lbl_pt_use_val.Text = "pt_use_val";
+			this.lbl_pt_use_val.Text = "";
 			this.lbl_pt_use_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_use_val);
 			//
@@ -283,7 +283,7 @@ namespace EvviZo
 			this.lbl_pt_service_val.Name = "lbl_pt_service_val";
 			this.lbl_pt_service_val.Size = new Size(120, 20);
 			this.lbl_pt_service_val.TabIndex = 23;
-			this.lbl_pt_service_val.Text = "pt_service_val";
+			this.lbl_pt_service_val.Text = "";
 			this.lbl_pt_service_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_service_val);
 			//
@@ -321,7 +321,7 @@ namespace EvviZo
 			this.lbl_pt_add_val.Name = "lbl_pt_add_val";
 			this.lbl_pt_add_val.Size = new Size(120, 20);
 			this.lbl_pt_add_val.TabIndex = 27;
-			this.lbl_pt_add_val.Text = "pt_add_val";
+			this.lbl_pt_add_val.Text = "";
 			this.lbl_pt_add_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_add_val);
 			//
@@ -341,7 +341,7 @@ namespace EvviZo
 			this.lbl_msg_pt2.Name = "lbl_msg_pt2";
 			this.lbl_msg_pt2.Size = new Size(120, 20);
 			this.lbl_msg_pt2.TabIndex = 29;
-			this.lbl_msg_pt2.Text = "msg_pt2";
+			this.lbl_msg_pt2.Text = "ポイントを使用します。";
 			this.lbl_msg_pt2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_pt2);
 			//
@@ -351,7 +351,7 @@ namespace EvviZo
 			this.lbl_msg_pt1.Name = "lbl_msg_pt1";
 			this.lbl_msg_pt1.Size = new Size(120, 20);
 			this.lbl_msg_pt1.TabIndex = 30;
-			this.lbl_msg_pt1.Text = "msg_pt1";
+			this.lbl_msg_pt1.Text = "";
 			this.lbl_msg_pt1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_pt1);
 			//
@@ -389,7 +389,7 @@ namespace EvviZo
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new Size(120, 20);
 			this.lbl_msg.TabIndex = 34;
-			this.lbl_msg.Text = "msg";
+			this.lbl_msg.Text = "";
 			this.lbl_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_msg);
 			//
@@ -425,7 +425,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(90, 28);
 			this.btn_dummy.TabIndex = 38;
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			this.btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_dummy);
 			//

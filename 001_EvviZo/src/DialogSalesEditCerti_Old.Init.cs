@@ -115,7 +115,7 @@ namespace EvviZo
 			this.lbl_msg_unpaid2.Name = "lbl_msg_unpaid2";
 			this.lbl_msg_unpaid2.Size = new Size(120, 20);
 			this.lbl_msg_unpaid2.TabIndex = 6;
-			this.lbl_msg_unpaid2.Text = "msg_unpaid2";
+			this.lbl_msg_unpaid2.Text = "未収金があります。";
 			this.lbl_msg_unpaid2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_unpaid2);
 			//
@@ -125,7 +125,7 @@ namespace EvviZo
 			this.lbl_msg_unpaid1.Name = "lbl_msg_unpaid1";
 			this.lbl_msg_unpaid1.Size = new Size(120, 20);
 			this.lbl_msg_unpaid1.TabIndex = 7;
-			this.lbl_msg_unpaid1.Text = "msg_unpaid1";
+			this.lbl_msg_unpaid1.Text = "";
 			this.lbl_msg_unpaid1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_unpaid1);
 			//
@@ -153,7 +153,7 @@ namespace EvviZo
 			this.lbl_msg_ins2.Name = "lbl_msg_ins2";
 			this.lbl_msg_ins2.Size = new Size(120, 20);
 			this.lbl_msg_ins2.TabIndex = 10;
-			this.lbl_msg_ins2.Text = "msg_ins2";
+			this.lbl_msg_ins2.Text = "保険を適用します。";
 			this.lbl_msg_ins2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_ins2);
 			//
@@ -163,7 +163,7 @@ namespace EvviZo
 			this.lbl_msg_ins1.Name = "lbl_msg_ins1";
 			this.lbl_msg_ins1.Size = new Size(120, 20);
 			this.lbl_msg_ins1.TabIndex = 11;
-			this.lbl_msg_ins1.Text = "msg_ins1";
+			this.lbl_msg_ins1.Text = "";
 			this.lbl_msg_ins1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_ins1);
 			//
@@ -218,7 +218,7 @@ namespace EvviZo
 			this.lbl_pt_total_op_symbol.Name = "lbl_pt_total_op_symbol";
 			this.lbl_pt_total_op_symbol.Size = new Size(120, 20);
 			this.lbl_pt_total_op_symbol.TabIndex = 17;
-			this.lbl_pt_total_op_symbol.Text = "pt_total_op_symbol";
+			this.lbl_pt_total_op_symbol.Text = "";
 			this.lbl_pt_total_op_symbol.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_total_op_symbol);
 			//
@@ -228,7 +228,7 @@ namespace EvviZo
 			this.lbl_pt_total_val.Name = "lbl_pt_total_val";
 			this.lbl_pt_total_val.Size = new Size(120, 20);
 			this.lbl_pt_total_val.TabIndex = 18;
-			this.lbl_pt_total_val.Text = "pt_total_val";
+			this.lbl_pt_total_val.Text = "";
 			this.lbl_pt_total_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_total_val);
 			//
@@ -266,7 +266,7 @@ namespace EvviZo
 			this.lbl_pt_use_val.Name = "lbl_pt_use_val";
 			this.lbl_pt_use_val.Size = new Size(120, 20);
 			this.lbl_pt_use_val.TabIndex = 22;
-			this.lbl_pt_use_val.Text = "pt_use_val";
+			this.lbl_pt_use_val.Text = "";
 			this.lbl_pt_use_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_use_val);
 			//
@@ -304,7 +304,7 @@ namespace EvviZo
 			this.lbl_pt_service_val.Name = "lbl_pt_service_val";
 			this.lbl_pt_service_val.Size = new Size(120, 20);
 			this.lbl_pt_service_val.TabIndex = 26;
-			this.lbl_pt_service_val.Text = "pt_service_val";
+			this.lbl_pt_service_val.Text = "";
 			this.lbl_pt_service_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_service_val);
 			//
@@ -342,7 +342,7 @@ namespace EvviZo
 			this.lbl_pt_add_val.Name = "lbl_pt_add_val";
 			this.lbl_pt_add_val.Size = new Size(120, 20);
 			this.lbl_pt_add_val.TabIndex = 30;
-			this.lbl_pt_add_val.Text = "pt_add_val";
+			this.lbl_pt_add_val.Text = "";
 			this.lbl_pt_add_val.AutoSize = false;
 			this.Controls.Add(this.lbl_pt_add_val);
 			//
@@ -362,7 +362,7 @@ namespace EvviZo
 			this.lbl_msg_pt2.Name = "lbl_msg_pt2";
 			this.lbl_msg_pt2.Size = new Size(120, 20);
 			this.lbl_msg_pt2.TabIndex = 32;
-			this.lbl_msg_pt2.Text = "msg_pt2";
+			this.lbl_msg_pt2.Text = "ポイントを使用します。";
 			this.lbl_msg_pt2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_pt2);
 			//
@@ -372,7 +372,7 @@ namespace EvviZo
 			this.lbl_msg_pt1.Name = "lbl_msg_pt1";
 			this.lbl_msg_pt1.Size = new Size(120, 20);
 			this.lbl_msg_pt1.TabIndex = 33;
-			this.lbl_msg_pt1.Text = "msg_pt1";
+			this.lbl_msg_pt1.Text = "";
 			this.lbl_msg_pt1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_pt1);
 			//
@@ -410,7 +410,7 @@ namespace EvviZo
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new Size(120, 20);
 			this.lbl_msg.TabIndex = 37;
-			this.lbl_msg.Text = "msg";
+			this.lbl_msg.Text = "";
 			this.lbl_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_msg);
 			//

@@ -41,7 +41,7 @@ namespace EvviZo
 			this.btn_pdf2.Name = "btn_pdf2";
 			this.btn_pdf2.Size = new Size(90, 28);
 			this.btn_pdf2.TabIndex = 1;
-			this.btn_pdf2.Text = "pdf2";
+			this.btn_pdf2.Text = "PDF";
 			this.btn_pdf2.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_pdf2);
 			//
@@ -51,7 +51,7 @@ namespace EvviZo
 			this.lbl_msg1.Name = "lbl_msg1";
 			this.lbl_msg1.Size = new Size(120, 20);
 			this.lbl_msg1.TabIndex = 2;
-			this.lbl_msg1.Text = "msg1";
+			this.lbl_msg1.Text = "";
 			this.lbl_msg1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg1);
 			//
@@ -97,7 +97,7 @@ namespace EvviZo
 			this.lbl_msg2.Name = "lbl_msg2";
 			this.lbl_msg2.Size = new Size(120, 20);
 			this.lbl_msg2.TabIndex = 7;
-			this.lbl_msg2.Text = "msg2";
+			this.lbl_msg2.Text = "";
 			this.lbl_msg2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg2);
 			//
@@ -107,7 +107,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(90, 28);
 			this.btn_dummy.TabIndex = 8;
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			this.btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_dummy);
 			//

@@ -94,7 +94,7 @@ namespace EvviZo
 			this.cbx_change_card_corp.Name = "cbx_change_card_corp";
 			this.cbx_change_card_corp.Size = new Size(150, 22);
 			this.cbx_change_card_corp.TabIndex = 4;
-			this.cbx_change_card_corp.Text = "change_card_corp";
+			this.cbx_change_card_corp.Text = "カード会社変更";
 			this.cbx_change_card_corp.AutoSize = false;
 			this.Controls.Add(this.cbx_change_card_corp);
 			//
@@ -132,7 +132,7 @@ namespace EvviZo
 			this.cbx_exchange_payment.Name = "cbx_exchange_payment";
 			this.cbx_exchange_payment.Size = new Size(150, 22);
 			this.cbx_exchange_payment.TabIndex = 8;
-			this.cbx_exchange_payment.Text = "exchange_payment";
+			this.cbx_exchange_payment.Text = "支払方法変更";
 			this.cbx_exchange_payment.AutoSize = false;
 			this.Controls.Add(this.cbx_exchange_payment);
 			//
@@ -150,7 +150,7 @@ namespace EvviZo
 			this.lbl_card_corp_after.Name = "lbl_card_corp_after";
 			this.lbl_card_corp_after.Size = new Size(120, 20);
 			this.lbl_card_corp_after.TabIndex = 10;
-			this.lbl_card_corp_after.Text = "card_corp_after";
+			this.lbl_card_corp_after.Text = "";
 			this.lbl_card_corp_after.AutoSize = false;
 			this.Controls.Add(this.lbl_card_corp_after);
 			//
@@ -160,7 +160,7 @@ namespace EvviZo
 			this.lbl_card_corp_before.Name = "lbl_card_corp_before";
 			this.lbl_card_corp_before.Size = new Size(120, 20);
 			this.lbl_card_corp_before.TabIndex = 11;
-			this.lbl_card_corp_before.Text = "card_corp_before";
+			this.lbl_card_corp_before.Text = "";
 			this.lbl_card_corp_before.AutoSize = false;
 			this.Controls.Add(this.lbl_card_corp_before);
 			//
@@ -180,7 +180,7 @@ namespace EvviZo
 			this.lbl_card_after.Name = "lbl_card_after";
 			this.lbl_card_after.Size = new Size(120, 20);
 			this.lbl_card_after.TabIndex = 13;
-			this.lbl_card_after.Text = "card_after";
+			this.lbl_card_after.Text = "";
 			this.lbl_card_after.AutoSize = false;
 			this.Controls.Add(this.lbl_card_after);
 			//
@@ -190,7 +190,7 @@ namespace EvviZo
 			this.lbl_card_before.Name = "lbl_card_before";
 			this.lbl_card_before.Size = new Size(120, 20);
 			this.lbl_card_before.TabIndex = 14;
-			this.lbl_card_before.Text = "card_before";
+			this.lbl_card_before.Text = "";
 			this.lbl_card_before.AutoSize = false;
 			this.Controls.Add(this.lbl_card_before);
 			//
@@ -250,7 +250,7 @@ namespace EvviZo
 			this.lbl_cash_after.Name = "lbl_cash_after";
 			this.lbl_cash_after.Size = new Size(120, 20);
 			this.lbl_cash_after.TabIndex = 20;
-			this.lbl_cash_after.Text = "cash_after";
+			this.lbl_cash_after.Text = "";
 			this.lbl_cash_after.AutoSize = false;
 			this.Controls.Add(this.lbl_cash_after);
 			//
@@ -260,7 +260,7 @@ namespace EvviZo
 			this.lbl_cash_before.Name = "lbl_cash_before";
 			this.lbl_cash_before.Size = new Size(120, 20);
 			this.lbl_cash_before.TabIndex = 21;
-			this.lbl_cash_before.Text = "cash_before";
+			this.lbl_cash_before.Text = "";
 			this.lbl_cash_before.AutoSize = false;
 			this.Controls.Add(this.lbl_cash_before);
 			//
@@ -316,7 +316,7 @@ namespace EvviZo
 			this.lbl_selfreg_selfreg_after.Name = "lbl_selfreg_selfreg_after";
 			this.lbl_selfreg_selfreg_after.Size = new Size(120, 20);
 			this.lbl_selfreg_selfreg_after.TabIndex = 27;
-			this.lbl_selfreg_selfreg_after.Text = "selfreg_selfreg_after";
+			this.lbl_selfreg_selfreg_after.Text = "";
 			this.lbl_selfreg_selfreg_after.AutoSize = false;
 			this.Controls.Add(this.lbl_selfreg_selfreg_after);
 			//
@@ -326,7 +326,7 @@ namespace EvviZo
 			this.lbl_selfreg_selfreg_before.Name = "lbl_selfreg_selfreg_before";
 			this.lbl_selfreg_selfreg_before.Size = new Size(120, 20);
 			this.lbl_selfreg_selfreg_before.TabIndex = 28;
-			this.lbl_selfreg_selfreg_before.Text = "selfreg_selfreg_before";
+			this.lbl_selfreg_selfreg_before.Text = "";
 			this.lbl_selfreg_selfreg_before.AutoSize = false;
 			this.Controls.Add(this.lbl_selfreg_selfreg_before);
 			//
@@ -376,7 +376,7 @@ namespace EvviZo
 			this.lbl_selfreg_cash_after.Name = "lbl_selfreg_cash_after";
 			this.lbl_selfreg_cash_after.Size = new Size(120, 20);
 			this.lbl_selfreg_cash_after.TabIndex = 33;
-			this.lbl_selfreg_cash_after.Text = "selfreg_cash_after";
+			this.lbl_selfreg_cash_after.Text = "";
 			this.lbl_selfreg_cash_after.AutoSize = false;
 			this.Controls.Add(this.lbl_selfreg_cash_after);
 			//
@@ -386,7 +386,7 @@ namespace EvviZo
 			this.lbl_selfreg_cash_before.Name = "lbl_selfreg_cash_before";
 			this.lbl_selfreg_cash_before.Size = new Size(120, 20);
 			this.lbl_selfreg_cash_before.TabIndex = 34;
-			this.lbl_selfreg_cash_before.Text = "selfreg_cash_before";
+			this.lbl_selfreg_cash_before.Text = "";
 			this.lbl_selfreg_cash_before.AutoSize = false;
 			this.Controls.Add(this.lbl_selfreg_cash_before);
 			//
@@ -396,7 +396,7 @@ namespace EvviZo
 			this.cbx_selfreg_exchange_payment.Name = "cbx_selfreg_exchange_payment";
 			this.cbx_selfreg_exchange_payment.Size = new Size(150, 22);
 			this.cbx_selfreg_exchange_payment.TabIndex = 35;
-			this.cbx_selfreg_exchange_payment.Text = "selfreg_exchange_payment";
+			this.cbx_selfreg_exchange_payment.Text = "支払方法変更";
 			this.cbx_selfreg_exchange_payment.AutoSize = false;
 			this.Controls.Add(this.cbx_selfreg_exchange_payment);
 			//

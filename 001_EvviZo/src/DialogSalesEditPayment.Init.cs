@@ -52,7 +52,7 @@ namespace EvviZo
 			this.cbx_change_card_corp.Name = "cbx_change_card_corp";
 			this.cbx_change_card_corp.Size = new Size(150, 22);
 			this.cbx_change_card_corp.TabIndex = 1;
-			this.cbx_change_card_corp.Text = "change_card_corp";
+			this.cbx_change_card_corp.Text = "カード会社変更";
 			this.cbx_change_card_corp.AutoSize = false;
 			this.Controls.Add(this.cbx_change_card_corp);
 			//
@@ -90,7 +90,7 @@ namespace EvviZo
 			this.cbx_exchange_payment.Name = "cbx_exchange_payment";
 			this.cbx_exchange_payment.Size = new Size(150, 22);
 			this.cbx_exchange_payment.TabIndex = 5;
-			this.cbx_exchange_payment.Text = "exchange_payment";
+			this.cbx_exchange_payment.Text = "支払方法変更";
 			this.cbx_exchange_payment.AutoSize = false;
 			this.Controls.Add(this.cbx_exchange_payment);
 			//
@@ -108,7 +108,7 @@ namespace EvviZo
 			this.lbl_card_corp_after.Name = "lbl_card_corp_after";
 			this.lbl_card_corp_after.Size = new Size(120, 20);
 			this.lbl_card_corp_after.TabIndex = 7;
-			this.lbl_card_corp_after.Text = "card_corp_after";
+			this.lbl_card_corp_after.Text = "";
 			this.lbl_card_corp_after.AutoSize = false;
 			this.Controls.Add(this.lbl_card_corp_after);
 			//
@@ -118,7 +118,7 @@ namespace EvviZo
 			this.lbl_card_corp_before.Name = "lbl_card_corp_before";
 			this.lbl_card_corp_before.Size = new Size(120, 20);
 			this.lbl_card_corp_before.TabIndex = 8;
-			this.lbl_card_corp_before.Text = "card_corp_before";
+			this.lbl_card_corp_before.Text = "カード会社";
 			this.lbl_card_corp_before.AutoSize = false;
 			this.Controls.Add(this.lbl_card_corp_before);
 			//
@@ -138,7 +138,7 @@ namespace EvviZo
 			this.lbl_card_after.Name = "lbl_card_after";
 			this.lbl_card_after.Size = new Size(120, 20);
 			this.lbl_card_after.TabIndex = 10;
-			this.lbl_card_after.Text = "card_after";
+			this.lbl_card_after.Text = "";
 			this.lbl_card_after.AutoSize = false;
 			this.Controls.Add(this.lbl_card_after);
 			//
@@ -148,7 +148,7 @@ namespace EvviZo
 			this.lbl_card_before.Name = "lbl_card_before";
 			this.lbl_card_before.Size = new Size(120, 20);
 			this.lbl_card_before.TabIndex = 11;
-			this.lbl_card_before.Text = "card_before";
+			this.lbl_card_before.Text = "カード";
 			this.lbl_card_before.AutoSize = false;
 			this.Controls.Add(this.lbl_card_before);
 			//
@@ -208,7 +208,7 @@ namespace EvviZo
 			this.lbl_cash_after.Name = "lbl_cash_after";
 			this.lbl_cash_after.Size = new Size(120, 20);
 			this.lbl_cash_after.TabIndex = 17;
-			this.lbl_cash_after.Text = "cash_after";
+			this.lbl_cash_after.Text = "";
 			this.lbl_cash_after.AutoSize = false;
 			this.Controls.Add(this.lbl_cash_after);
 			//
@@ -218,7 +218,7 @@ namespace EvviZo
 			this.lbl_cash_before.Name = "lbl_cash_before";
 			this.lbl_cash_before.Size = new Size(120, 20);
 			this.lbl_cash_before.TabIndex = 18;
-			this.lbl_cash_before.Text = "cash_before";
+			this.lbl_cash_before.Text = "現金";
 			this.lbl_cash_before.AutoSize = false;
 			this.Controls.Add(this.lbl_cash_before);
 			//

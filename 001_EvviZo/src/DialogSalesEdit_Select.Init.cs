@@ -45,7 +45,7 @@ namespace EvviZo
 			this.btn_before_checkout.Name = "btn_before_checkout";
 			this.btn_before_checkout.Size = new Size(90, 28);
 			this.btn_before_checkout.TabIndex = 2;
-			this.btn_before_checkout.Text = "before_checkout";
+			this.btn_before_checkout.Text = "会計前";
 			this.btn_before_checkout.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_before_checkout);
 			//
@@ -55,7 +55,7 @@ namespace EvviZo
 			this.btn_after_checkout.Name = "btn_after_checkout";
 			this.btn_after_checkout.Size = new Size(90, 28);
 			this.btn_after_checkout.TabIndex = 3;
-			this.btn_after_checkout.Text = "after_checkout";
+			this.btn_after_checkout.Text = "会計後";
 			this.btn_after_checkout.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_after_checkout);
 			//
@@ -65,7 +65,7 @@ namespace EvviZo
 			this.lbl_msg_info_before1.Name = "lbl_msg_info_before1";
 			this.lbl_msg_info_before1.Size = new Size(120, 20);
 			this.lbl_msg_info_before1.TabIndex = 4;
-			this.lbl_msg_info_before1.Text = "msg_info_before1";
+			this.lbl_msg_info_before1.Text = "変更前";
 			this.lbl_msg_info_before1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_info_before1);
 			//
@@ -75,7 +75,7 @@ namespace EvviZo
 			this.lbl_msg_info_after1.Name = "lbl_msg_info_after1";
 			this.lbl_msg_info_after1.Size = new Size(120, 20);
 			this.lbl_msg_info_after1.TabIndex = 5;
-			this.lbl_msg_info_after1.Text = "msg_info_after1";
+			this.lbl_msg_info_after1.Text = "変更後";
 			this.lbl_msg_info_after1.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_info_after1);
 			//
@@ -85,7 +85,7 @@ namespace EvviZo
 			this.lbl_msg_info_before2.Name = "lbl_msg_info_before2";
 			this.lbl_msg_info_before2.Size = new Size(120, 20);
 			this.lbl_msg_info_before2.TabIndex = 6;
-			this.lbl_msg_info_before2.Text = "msg_info_before2";
+			this.lbl_msg_info_before2.Text = "";
 			this.lbl_msg_info_before2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_info_before2);
 			//
@@ -95,7 +95,7 @@ namespace EvviZo
 			this.lbl_msg_info_after2.Name = "lbl_msg_info_after2";
 			this.lbl_msg_info_after2.Size = new Size(120, 20);
 			this.lbl_msg_info_after2.TabIndex = 7;
-			this.lbl_msg_info_after2.Text = "msg_info_after2";
+			this.lbl_msg_info_after2.Text = "";
 			this.lbl_msg_info_after2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_info_after2);
 			//
@@ -105,7 +105,7 @@ namespace EvviZo
 			this.lbl_title.Name = "lbl_title";
 			this.lbl_title.Size = new Size(120, 20);
 			this.lbl_title.TabIndex = 8;
-			this.lbl_title.Text = "title";
+			this.lbl_title.Text = "";
 			this.lbl_title.AutoSize = false;
 			this.Controls.Add(this.lbl_title);
 			//
@@ -115,7 +115,7 @@ namespace EvviZo
 			this.lbl_msg_info_before3.Name = "lbl_msg_info_before3";
 			this.lbl_msg_info_before3.Size = new Size(120, 20);
 			this.lbl_msg_info_before3.TabIndex = 9;
-			this.lbl_msg_info_before3.Text = "msg_info_before3";
+			this.lbl_msg_info_before3.Text = "";
 			this.lbl_msg_info_before3.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_info_before3);
 			//
@@ -125,7 +125,7 @@ namespace EvviZo
 			this.lbl_msg_info_after3.Name = "lbl_msg_info_after3";
 			this.lbl_msg_info_after3.Size = new Size(120, 20);
 			this.lbl_msg_info_after3.TabIndex = 10;
-			this.lbl_msg_info_after3.Text = "msg_info_after3";
+			this.lbl_msg_info_after3.Text = "";
 			this.lbl_msg_info_after3.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_info_after3);
 			//

@@ -32,7 +32,7 @@ namespace EvviZo
             this.btn_freq2.Name = "btn_freq2";
             this.btn_freq2.Size = new System.Drawing.Size(100, 30);
             this.btn_freq2.UseVisualStyleBackColor = true;
-            this.btn_freq2.Text = "Freq2";
+            this.btn_freq2.Text = "よく使う条件2";
             //
             // btn_cancel
             //
@@ -40,7 +40,7 @@ namespace EvviZo
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
             this.btn_cancel.UseVisualStyleBackColor = true;
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // btn_freq1
             //
@@ -48,7 +48,7 @@ namespace EvviZo
             this.btn_freq1.Name = "btn_freq1";
             this.btn_freq1.Size = new System.Drawing.Size(100, 30);
             this.btn_freq1.UseVisualStyleBackColor = true;
-            this.btn_freq1.Text = "Freq1";
+            this.btn_freq1.Text = "よく使う条件1";
             //
             // pbx_icon
             //
@@ -68,7 +68,7 @@ namespace EvviZo
             this.lbl_cond.Location = new System.Drawing.Point(8, 54);
             this.lbl_cond.Name = "lbl_cond";
             this.lbl_cond.Size = new System.Drawing.Size(120, 20);
-            this.lbl_cond.Text = "Cond";
+            this.lbl_cond.Text = "";
             //
             // btn_select
             //
@@ -76,7 +76,7 @@ namespace EvviZo
             this.btn_select.Name = "btn_select";
             this.btn_select.Size = new System.Drawing.Size(100, 30);
             this.btn_select.UseVisualStyleBackColor = true;
-            this.btn_select.Text = "Select";
+            this.btn_select.Text = "選択";
             //
             // DialogSearchCondRegist
             //

@@ -24,7 +24,7 @@ namespace EvviZo
             this.btn_edit.Name = "btn_edit";
             this.btn_edit.Size = new System.Drawing.Size(100, 30);
             this.btn_edit.UseVisualStyleBackColor = true;
-            this.btn_edit.Text = "Edit";
+            this.btn_edit.Text = "編集";
             //
             // btn_register
             //
@@ -32,7 +32,7 @@ namespace EvviZo
             this.btn_register.Name = "btn_register";
             this.btn_register.Size = new System.Drawing.Size(100, 30);
             this.btn_register.UseVisualStyleBackColor = true;
-            this.btn_register.Text = "Register";
+            this.btn_register.Text = "登録";
             //
             // btn_cancel
             //
@@ -40,7 +40,7 @@ namespace EvviZo
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
             this.btn_cancel.UseVisualStyleBackColor = true;
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // tbx_content
             //
@@ -53,7 +53,7 @@ namespace EvviZo
             this.lbl_date.Location = new System.Drawing.Point(482, 8);
             this.lbl_date.Name = "lbl_date";
             this.lbl_date.Size = new System.Drawing.Size(120, 20);
-            this.lbl_date.Text = "Date";
+            this.lbl_date.Text = "";
             //
             // Label1
             //

@@ -78,7 +78,7 @@ namespace EvviZo
 			this.cbx_start_loss.Name = "cbx_start_loss";
 			this.cbx_start_loss.Size = new Size(150, 22);
 			this.cbx_start_loss.TabIndex = 5;
-			this.cbx_start_loss.Text = "start_loss";
+			this.cbx_start_loss.Text = "貸倒処理";
 			this.cbx_start_loss.AutoSize = false;
 			this.Controls.Add(this.cbx_start_loss);
 			//

@@ -111,7 +111,7 @@ namespace EvviZo
 			this.gbx_comment.Name = "gbx_comment";
 			this.gbx_comment.Size = new Size(200, 70);
 			this.gbx_comment.TabIndex = 3;
-			this.gbx_comment.Text = "comment";
+			this.gbx_comment.Text = "コメント";
 			this.Controls.Add(this.gbx_comment);
 			//
 			// cbbx_comment_title
@@ -128,7 +128,7 @@ namespace EvviZo
 			this.cbx_print_comment.Name = "cbx_print_comment";
 			this.cbx_print_comment.Size = new Size(150, 22);
 			this.cbx_print_comment.TabIndex = 5;
-			this.cbx_print_comment.Text = "print_comment";
+			this.cbx_print_comment.Text = "コメントを印刷";
 			this.cbx_print_comment.AutoSize = false;
 			this.Controls.Add(this.cbx_print_comment);
 			//
@@ -146,7 +146,7 @@ namespace EvviZo
 			this.cbx_print_dupe.Name = "cbx_print_dupe";
 			this.cbx_print_dupe.Size = new Size(150, 22);
 			this.cbx_print_dupe.TabIndex = 7;
-			this.cbx_print_dupe.Text = "print_dupe";
+			this.cbx_print_dupe.Text = "控えを印刷";
 			this.cbx_print_dupe.AutoSize = false;
 			this.Controls.Add(this.cbx_print_dupe);
 			//
@@ -156,7 +156,7 @@ namespace EvviZo
 			this.cbx_print_diagnosis.Name = "cbx_print_diagnosis";
 			this.cbx_print_diagnosis.Size = new Size(150, 22);
 			this.cbx_print_diagnosis.TabIndex = 8;
-			this.cbx_print_diagnosis.Text = "print_diagnosis";
+			this.cbx_print_diagnosis.Text = "診断名を印刷";
 			this.cbx_print_diagnosis.AutoSize = false;
 			this.Controls.Add(this.cbx_print_diagnosis);
 			//
@@ -174,7 +174,7 @@ namespace EvviZo
 			this.gbx_visit.Name = "gbx_visit";
 			this.gbx_visit.Size = new Size(200, 70);
 			this.gbx_visit.TabIndex = 10;
-			this.gbx_visit.Text = "visit";
+			this.gbx_visit.Text = "来院";
 			this.Controls.Add(this.gbx_visit);
 			//
 			// tbx_nextdate
@@ -191,7 +191,7 @@ namespace EvviZo
 			this.cbx_print_nextdate.Name = "cbx_print_nextdate";
 			this.cbx_print_nextdate.Size = new Size(150, 22);
 			this.cbx_print_nextdate.TabIndex = 12;
-			this.cbx_print_nextdate.Text = "print_nextdate";
+			this.cbx_print_nextdate.Text = "次回来院日を印刷";
 			this.cbx_print_nextdate.AutoSize = false;
 			this.Controls.Add(this.cbx_print_nextdate);
 			//
@@ -219,7 +219,7 @@ namespace EvviZo
 			this.btn_nextvisit_calendar.Name = "btn_nextvisit_calendar";
 			this.btn_nextvisit_calendar.Size = new Size(90, 28);
 			this.btn_nextvisit_calendar.TabIndex = 15;
-			this.btn_nextvisit_calendar.Text = "nextvisit_calendar";
+			this.btn_nextvisit_calendar.Text = "カレンダー";
 			this.btn_nextvisit_calendar.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_nextvisit_calendar);
 			//
@@ -229,7 +229,7 @@ namespace EvviZo
 			this.rbtn_nextdate_input.Name = "rbtn_nextdate_input";
 			this.rbtn_nextdate_input.Size = new Size(150, 22);
 			this.rbtn_nextdate_input.TabIndex = 16;
-			this.rbtn_nextdate_input.Text = "nextdate_input";
+			this.rbtn_nextdate_input.Text = "入力";
 			this.rbtn_nextdate_input.AutoSize = false;
 			this.Controls.Add(this.rbtn_nextdate_input);
 			//
@@ -239,7 +239,7 @@ namespace EvviZo
 			this.rbtn_nextdate_near.Name = "rbtn_nextdate_near";
 			this.rbtn_nextdate_near.Size = new Size(150, 22);
 			this.rbtn_nextdate_near.TabIndex = 17;
-			this.rbtn_nextdate_near.Text = "nextdate_near";
+			this.rbtn_nextdate_near.Text = "直近";
 			this.rbtn_nextdate_near.AutoSize = false;
 			this.Controls.Add(this.rbtn_nextdate_near);
 			//
@@ -257,7 +257,7 @@ namespace EvviZo
 			this.lbl_nextdate_reason.Name = "lbl_nextdate_reason";
 			this.lbl_nextdate_reason.Size = new Size(120, 20);
 			this.lbl_nextdate_reason.TabIndex = 19;
-			this.lbl_nextdate_reason.Text = "nextdate_reason";
+			this.lbl_nextdate_reason.Text = "次回来院理由";
 			this.lbl_nextdate_reason.AutoSize = false;
 			this.Controls.Add(this.lbl_nextdate_reason);
 			//
@@ -303,7 +303,7 @@ namespace EvviZo
 			this.cbx_add_rsrv.Name = "cbx_add_rsrv";
 			this.cbx_add_rsrv.Size = new Size(150, 22);
 			this.cbx_add_rsrv.TabIndex = 24;
-			this.cbx_add_rsrv.Text = "add_rsrv";
+			this.cbx_add_rsrv.Text = "予約追加";
 			this.cbx_add_rsrv.AutoSize = false;
 			this.Controls.Add(this.cbx_add_rsrv);
 			//
@@ -313,7 +313,7 @@ namespace EvviZo
 			this.lbl_nextdate.Name = "lbl_nextdate";
 			this.lbl_nextdate.Size = new Size(120, 20);
 			this.lbl_nextdate.TabIndex = 25;
-			this.lbl_nextdate.Text = "nextdate";
+			this.lbl_nextdate.Text = "次回来院日";
 			this.lbl_nextdate.AutoSize = false;
 			this.Controls.Add(this.lbl_nextdate);
 			//
@@ -323,7 +323,7 @@ namespace EvviZo
 			this.lbl_reprint_info.Name = "lbl_reprint_info";
 			this.lbl_reprint_info.Size = new Size(120, 20);
 			this.lbl_reprint_info.TabIndex = 26;
-			this.lbl_reprint_info.Text = "reprint_info";
+			this.lbl_reprint_info.Text = "再印刷";
 			this.lbl_reprint_info.AutoSize = false;
 			this.Controls.Add(this.lbl_reprint_info);
 			//
@@ -382,7 +382,7 @@ namespace EvviZo
 			this.lbl_land.Name = "lbl_land";
 			this.lbl_land.Size = new Size(120, 20);
 			this.lbl_land.TabIndex = 32;
-			this.lbl_land.Text = "land";
+			this.lbl_land.Text = "";
 			this.lbl_land.AutoSize = false;
 			this.Controls.Add(this.lbl_land);
 			//
@@ -392,7 +392,7 @@ namespace EvviZo
 			this.lbl_paper_name.Name = "lbl_paper_name";
 			this.lbl_paper_name.Size = new Size(120, 20);
 			this.lbl_paper_name.TabIndex = 33;
-			this.lbl_paper_name.Text = "paper_name";
+			this.lbl_paper_name.Text = "";
 			this.lbl_paper_name.AutoSize = false;
 			this.Controls.Add(this.lbl_paper_name);
 			//
@@ -402,7 +402,7 @@ namespace EvviZo
 			this.lbl_prt_name.Name = "lbl_prt_name";
 			this.lbl_prt_name.Size = new Size(120, 20);
 			this.lbl_prt_name.TabIndex = 34;
-			this.lbl_prt_name.Text = "prt_name";
+			this.lbl_prt_name.Text = "";
 			this.lbl_prt_name.AutoSize = false;
 			this.Controls.Add(this.lbl_prt_name);
 			//
@@ -412,7 +412,7 @@ namespace EvviZo
 			this.gbx_msg.Name = "gbx_msg";
 			this.gbx_msg.Size = new Size(200, 70);
 			this.gbx_msg.TabIndex = 35;
-			this.gbx_msg.Text = "msg";
+			this.gbx_msg.Text = "";
 			this.Controls.Add(this.gbx_msg);
 			//
 			// lbl_msg
@@ -421,7 +421,7 @@ namespace EvviZo
 			this.lbl_msg.Name = "lbl_msg";
 			this.lbl_msg.Size = new Size(120, 20);
 			this.lbl_msg.TabIndex = 36;
-			this.lbl_msg.Text = "msg";
+			this.lbl_msg.Text = "";
 			this.lbl_msg.AutoSize = false;
 			this.Controls.Add(this.lbl_msg);
 			//
@@ -449,7 +449,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(90, 28);
 			this.btn_dummy.TabIndex = 39;
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			this.btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_dummy);
 			//
@@ -459,7 +459,7 @@ namespace EvviZo
 			this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
 			this.lbl_msg_prtset_load.Size = new Size(120, 20);
 			this.lbl_msg_prtset_load.TabIndex = 40;
-			this.lbl_msg_prtset_load.Text = "msg_prtset_load";
+			this.lbl_msg_prtset_load.Text = "印刷設定を読み込んでいます";
 			this.lbl_msg_prtset_load.AutoSize = false;
 			this.Controls.Add(this.lbl_msg_prtset_load);
 			//
@@ -487,7 +487,7 @@ namespace EvviZo
 			this.lbl_next_time.Name = "lbl_next_time";
 			this.lbl_next_time.Size = new Size(120, 20);
 			this.lbl_next_time.TabIndex = 43;
-			this.lbl_next_time.Text = "next_time";
+			this.lbl_next_time.Text = "次回";
 			this.lbl_next_time.AutoSize = false;
 			this.Controls.Add(this.lbl_next_time);
 			//
@@ -497,7 +497,7 @@ namespace EvviZo
 			this.gbx_multi.Name = "gbx_multi";
 			this.gbx_multi.Size = new Size(200, 70);
 			this.gbx_multi.TabIndex = 44;
-			this.gbx_multi.Text = "multi";
+			this.gbx_multi.Text = "複数";
 			this.Controls.Add(this.gbx_multi);
 			//
 			// rbtn_multi_print_separate
@@ -506,7 +506,7 @@ namespace EvviZo
 			this.rbtn_multi_print_separate.Name = "rbtn_multi_print_separate";
 			this.rbtn_multi_print_separate.Size = new Size(150, 22);
 			this.rbtn_multi_print_separate.TabIndex = 45;
-			this.rbtn_multi_print_separate.Text = "multi_print_separate";
+			this.rbtn_multi_print_separate.Text = "別々に印刷";
 			this.rbtn_multi_print_separate.AutoSize = false;
 			this.Controls.Add(this.rbtn_multi_print_separate);
 			//
@@ -516,7 +516,7 @@ namespace EvviZo
 			this.rbtn_multi_print_merge.Name = "rbtn_multi_print_merge";
 			this.rbtn_multi_print_merge.Size = new Size(150, 22);
 			this.rbtn_multi_print_merge.TabIndex = 46;
-			this.rbtn_multi_print_merge.Text = "multi_print_merge";
+			this.rbtn_multi_print_merge.Text = "まとめて印刷";
 			this.rbtn_multi_print_merge.AutoSize = false;
 			this.Controls.Add(this.rbtn_multi_print_merge);
 			//
@@ -554,7 +554,7 @@ namespace EvviZo
 			this.btn_cashier_default.Name = "btn_cashier_default";
 			this.btn_cashier_default.Size = new Size(90, 28);
 			this.btn_cashier_default.TabIndex = 50;
-			this.btn_cashier_default.Text = "cashier_default";
+			this.btn_cashier_default.Text = "既定のレジ";
 			this.btn_cashier_default.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_cashier_default);
 			//
@@ -574,7 +574,7 @@ namespace EvviZo
 			this.cbx_print_attending.Name = "cbx_print_attending";
 			this.cbx_print_attending.Size = new Size(150, 22);
 			this.cbx_print_attending.TabIndex = 52;
-			this.cbx_print_attending.Text = "print_attending";
+			this.cbx_print_attending.Text = "担当医を印刷";
 			this.cbx_print_attending.AutoSize = false;
 			this.Controls.Add(this.cbx_print_attending);
 			//

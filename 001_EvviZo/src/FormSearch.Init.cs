@@ -134,7 +134,7 @@ namespace EvviZo
 			this.ButtonReturn_Left.Name = "btn_home";
 			this.ButtonReturn_Left.Size = new System.Drawing.Size(100, 30);
 			this.ButtonReturn_Left.UseVisualStyleBackColor = true;
-			this.ButtonReturn_Left.Text = "Home";
+			this.ButtonReturn_Left.Text = "ホーム";
 			//
 			// btn_search_simple
 			//
@@ -142,7 +142,7 @@ namespace EvviZo
 			this.ButtonSearch_Simple.Name = "btn_search_simple";
 			this.ButtonSearch_Simple.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearch_Simple.UseVisualStyleBackColor = true;
-			this.ButtonSearch_Simple.Text = "Search simple";
+			this.ButtonSearch_Simple.Text = "簡易検索";
 			//
 			// tbx_searchword_simple
 			//
@@ -162,98 +162,98 @@ namespace EvviZo
 			this.CheckboxSex.Location = new System.Drawing.Point(8, 8);
 			this.CheckboxSex.Name = "cbx_sex";
 			this.CheckboxSex.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxSex.Text = "Sex";
+			this.CheckboxSex.Text = "性別";
 			//
 			// cbx_hedge_no
 			//
 			this.CheckboxHedgeNo.Location = new System.Drawing.Point(154, 8);
 			this.CheckboxHedgeNo.Name = "cbx_hedge_no";
 			this.CheckboxHedgeNo.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxHedgeNo.Text = "Hedge no";
+			this.CheckboxHedgeNo.Text = "";
 			//
 			// cbx_custmemo
 			//
 			this.CheckBox1.Location = new System.Drawing.Point(300, 8);
 			this.CheckBox1.Name = "cbx_custmemo";
 			this.CheckBox1.Size = new System.Drawing.Size(140, 22);
-			this.CheckBox1.Text = "Custmemo";
+			this.CheckBox1.Text = "顧客メモ";
 			//
 			// cbx_petmemo
 			//
 			this.CheckboxPetmemo.Location = new System.Drawing.Point(8, 36);
 			this.CheckboxPetmemo.Name = "cbx_petmemo";
 			this.CheckboxPetmemo.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxPetmemo.Text = "Petmemo";
+			this.CheckboxPetmemo.Text = "ペットメモ";
 			//
 			// cbx_breed
 			//
 			this.CheckboxBreed.Location = new System.Drawing.Point(154, 36);
 			this.CheckboxBreed.Name = "cbx_breed";
 			this.CheckboxBreed.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxBreed.Text = "Breed";
+			this.CheckboxBreed.Text = "品種";
 			//
 			// cbx_tel
 			//
 			this.CheckboxTel.Location = new System.Drawing.Point(300, 36);
 			this.CheckboxTel.Name = "cbx_tel";
 			this.CheckboxTel.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxTel.Text = "Tel";
+			this.CheckboxTel.Text = "電話番号";
 			//
 			// cbx_microchipid
 			//
 			this.CheckboxMicroChipId.Location = new System.Drawing.Point(8, 64);
 			this.CheckboxMicroChipId.Name = "cbx_microchipid";
 			this.CheckboxMicroChipId.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxMicroChipId.Text = "Microchipid";
+			this.CheckboxMicroChipId.Text = "マイクロチップID";
 			//
 			// cbx_kind
 			//
 			this.CheckboxKind.Location = new System.Drawing.Point(154, 64);
 			this.CheckboxKind.Name = "cbx_kind";
 			this.CheckboxKind.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxKind.Text = "Kind";
+			this.CheckboxKind.Text = "種類";
 			//
 			// cbx_address
 			//
 			this.CheckboxAddress.Location = new System.Drawing.Point(300, 64);
 			this.CheckboxAddress.Name = "cbx_address";
 			this.CheckboxAddress.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxAddress.Text = "Address";
+			this.CheckboxAddress.Text = "住所";
 			//
 			// cbx_rabies_no
 			//
 			this.CheckBox13.Location = new System.Drawing.Point(8, 92);
 			this.CheckBox13.Name = "cbx_rabies_no";
 			this.CheckBox13.Size = new System.Drawing.Size(140, 22);
-			this.CheckBox13.Text = "Rabies no";
+			this.CheckBox13.Text = "狂犬病番号";
 			//
 			// cbx_petname
 			//
 			this.CheckboxPetname.Location = new System.Drawing.Point(154, 92);
 			this.CheckboxPetname.Name = "cbx_petname";
 			this.CheckboxPetname.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxPetname.Text = "Petname";
+			this.CheckboxPetname.Text = "ペット名";
 			//
 			// cbx_custname
 			//
 			this.CheckboxCustname.Location = new System.Drawing.Point(300, 92);
 			this.CheckboxCustname.Name = "cbx_custname";
 			this.CheckboxCustname.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxCustname.Text = "Custname";
+			this.CheckboxCustname.Text = "飼い主名";
 			//
 			// cbx_karte_no
 			//
 			this.CheckboxKarteno.Location = new System.Drawing.Point(8, 120);
 			this.CheckboxKarteno.Name = "cbx_karte_no";
 			this.CheckboxKarteno.Size = new System.Drawing.Size(140, 22);
-			this.CheckboxKarteno.Text = "Karte no";
+			this.CheckboxKarteno.Text = "カルテ番号";
 			//
 			// cbx_customer_no
 			//
 			this.CheckBoxCustomerNo.Location = new System.Drawing.Point(154, 120);
 			this.CheckBoxCustomerNo.Name = "cbx_customer_no";
 			this.CheckBoxCustomerNo.Size = new System.Drawing.Size(140, 22);
-			this.CheckBoxCustomerNo.Text = "Customer no";
+			this.CheckBoxCustomerNo.Text = "顧客番号";
 			//
 			// Label2
 			//
@@ -268,7 +268,7 @@ namespace EvviZo
 			this.ButtonEnablecheckboxes.Name = "btn_enable_checkboxes";
 			this.ButtonEnablecheckboxes.Size = new System.Drawing.Size(100, 30);
 			this.ButtonEnablecheckboxes.UseVisualStyleBackColor = true;
-			this.ButtonEnablecheckboxes.Text = "Enable checkboxes";
+			this.ButtonEnablecheckboxes.Text = "チェックボックスを使う";
 			//
 			// pnl_checkboxes
 			//
@@ -296,7 +296,7 @@ namespace EvviZo
 			this.ButtonReserveAtLeftTabArea.Name = "btn_reserve_lefttab";
 			this.ButtonReserveAtLeftTabArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonReserveAtLeftTabArea.UseVisualStyleBackColor = true;
-			this.ButtonReserveAtLeftTabArea.Text = "Reserve lefttab";
+			this.ButtonReserveAtLeftTabArea.Text = "予約";
 			//
 			// btn_reception_lefttab
 			//
@@ -304,7 +304,7 @@ namespace EvviZo
 			this.ButtonReceptionAtLeftButtonArea.Name = "btn_reception_lefttab";
 			this.ButtonReceptionAtLeftButtonArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonReceptionAtLeftButtonArea.UseVisualStyleBackColor = true;
-			this.ButtonReceptionAtLeftButtonArea.Text = "Reception lefttab";
+			this.ButtonReceptionAtLeftButtonArea.Text = "受付";
 			//
 			// btn_custinfo_lefttab
 			//
@@ -312,7 +312,7 @@ namespace EvviZo
 			this.ButtonCustinfoAtLeftTabArea.Name = "btn_custinfo_lefttab";
 			this.ButtonCustinfoAtLeftTabArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonCustinfoAtLeftTabArea.UseVisualStyleBackColor = true;
-			this.ButtonCustinfoAtLeftTabArea.Text = "Custinfo lefttab";
+			this.ButtonCustinfoAtLeftTabArea.Text = "顧客情報";
 			//
 			// btn_search_lefttab
 			//
@@ -320,7 +320,7 @@ namespace EvviZo
 			this.ButtonSearchAtLeftTabArea.Name = "btn_search_lefttab";
 			this.ButtonSearchAtLeftTabArea.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchAtLeftTabArea.UseVisualStyleBackColor = true;
-			this.ButtonSearchAtLeftTabArea.Text = "Search lefttab";
+			this.ButtonSearchAtLeftTabArea.Text = "検索";
 			//
 			// tbx_specified_word_1
 			//
@@ -333,7 +333,7 @@ namespace EvviZo
 			this.LabelSpecifiedCondition1.Location = new System.Drawing.Point(8, 8);
 			this.LabelSpecifiedCondition1.Name = "lbl_specified_cap_1";
 			this.LabelSpecifiedCondition1.Size = new System.Drawing.Size(120, 20);
-			this.LabelSpecifiedCondition1.Text = "Specified cap 1";
+			this.LabelSpecifiedCondition1.Text = "条件1";
 			//
 			// btn_clear_specified
 			//
@@ -341,7 +341,7 @@ namespace EvviZo
 			this.ButtonClearSpecified.Name = "btn_clear_specified";
 			this.ButtonClearSpecified.Size = new System.Drawing.Size(100, 30);
 			this.ButtonClearSpecified.UseVisualStyleBackColor = true;
-			this.ButtonClearSpecified.Text = "Clear specified";
+			this.ButtonClearSpecified.Text = "条件クリア";
 			//
 			// btn_clear_sp
 			//
@@ -349,7 +349,7 @@ namespace EvviZo
 			this.ButtonClearForTabPage3.Name = "btn_clear_sp";
 			this.ButtonClearForTabPage3.Size = new System.Drawing.Size(100, 30);
 			this.ButtonClearForTabPage3.UseVisualStyleBackColor = true;
-			this.ButtonClearForTabPage3.Text = "Clear sp";
+			this.ButtonClearForTabPage3.Text = "クリア";
 			//
 			// btn_search_specified
 			//
@@ -357,7 +357,7 @@ namespace EvviZo
 			this.ButtonSearchSpecified.Name = "btn_search_specified";
 			this.ButtonSearchSpecified.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchSpecified.UseVisualStyleBackColor = true;
-			this.ButtonSearchSpecified.Text = "Search specified";
+			this.ButtonSearchSpecified.Text = "条件検索";
 			//
 			// btn_search_sp
 			//
@@ -365,14 +365,14 @@ namespace EvviZo
 			this.ButtonSearchForTabPage3.Name = "btn_search_sp";
 			this.ButtonSearchForTabPage3.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchForTabPage3.UseVisualStyleBackColor = true;
-			this.ButtonSearchForTabPage3.Text = "Search sp";
+			this.ButtonSearchForTabPage3.Text = "検索";
 			//
 			// lbl_info
 			//
 			this.LabelInfo.Location = new System.Drawing.Point(220, 8);
 			this.LabelInfo.Name = "lbl_info";
 			this.LabelInfo.Size = new System.Drawing.Size(120, 20);
-			this.LabelInfo.Text = "Info";
+			this.LabelInfo.Text = "";
 			//
 			// tbx_searchword_sp
 			//
@@ -393,7 +393,7 @@ namespace EvviZo
 			this.ButtonSearchTabPage2.Name = "btn_search2";
 			this.ButtonSearchTabPage2.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSearchTabPage2.UseVisualStyleBackColor = true;
-			this.ButtonSearchTabPage2.Text = "Search2";
+			this.ButtonSearchTabPage2.Text = "検索";
 			//
 			// Label13
 			//
@@ -449,28 +449,28 @@ namespace EvviZo
 			this.Label9.Location = new System.Drawing.Point(788, 44);
 			this.Label9.Name = "lbl_user2date";
 			this.Label9.Size = new System.Drawing.Size(120, 20);
-			this.Label9.Text = "User2date";
+			this.Label9.Text = "ユーザー2日付";
 			//
 			// lbl_user2
 			//
 			this.Label8.Location = new System.Drawing.Point(8, 73);
 			this.Label8.Name = "lbl_user2";
 			this.Label8.Size = new System.Drawing.Size(120, 20);
-			this.Label8.Text = "User2";
+			this.Label8.Text = "ユーザー2";
 			//
 			// lbl_user1date
 			//
 			this.Label11.Location = new System.Drawing.Point(134, 73);
 			this.Label11.Name = "lbl_user1date";
 			this.Label11.Size = new System.Drawing.Size(120, 20);
-			this.Label11.Text = "User1date";
+			this.Label11.Text = "ユーザー1日付";
 			//
 			// lbl_user1
 			//
 			this.Label10.Location = new System.Drawing.Point(260, 73);
 			this.Label10.Name = "lbl_user1";
 			this.Label10.Size = new System.Drawing.Size(120, 20);
-			this.Label10.Text = "User1";
+			this.Label10.Text = "ユーザー1";
 			//
 			// Label15
 			//
@@ -567,7 +567,7 @@ namespace EvviZo
 			this.GroupDbRegist.Location = new System.Drawing.Point(8, 400);
 			this.GroupDbRegist.Name = "gbx_db_regist";
 			this.GroupDbRegist.Size = new System.Drawing.Size(460, 58);
-			this.GroupDbRegist.Text = "Db regist";
+			this.GroupDbRegist.Text = "登録";
 			//
 			// btn_db_regist
 			//
@@ -575,7 +575,7 @@ namespace EvviZo
 			this.ButtonDbRegist.Name = "btn_db_regist";
 			this.ButtonDbRegist.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDbRegist.UseVisualStyleBackColor = true;
-			this.ButtonDbRegist.Text = "Db regist";
+			this.ButtonDbRegist.Text = "登録";
 			//
 			// gbx_fileoutput
 			//
@@ -586,14 +586,14 @@ namespace EvviZo
 			this.GroupFileoutput.Location = new System.Drawing.Point(474, 400);
 			this.GroupFileoutput.Name = "gbx_fileoutput";
 			this.GroupFileoutput.Size = new System.Drawing.Size(460, 104);
-			this.GroupFileoutput.Text = "Fileoutput";
+			this.GroupFileoutput.Text = "ファイル出力";
 			//
 			// rbtn_fileoutput_csv
 			//
 			this.RadiobuttonCsv.Location = new System.Drawing.Point(8, 20);
 			this.RadiobuttonCsv.Name = "rbtn_fileoutput_csv";
 			this.RadiobuttonCsv.Size = new System.Drawing.Size(140, 22);
-			this.RadiobuttonCsv.Text = "Fileoutput csv";
+			this.RadiobuttonCsv.Text = "CSV出力";
 			//
 			// btn_fileoutput
 			//
@@ -601,21 +601,21 @@ namespace EvviZo
 			this.ButtonFileoutput.Name = "btn_fileoutput";
 			this.ButtonFileoutput.Size = new System.Drawing.Size(100, 30);
 			this.ButtonFileoutput.UseVisualStyleBackColor = true;
-			this.ButtonFileoutput.Text = "Fileoutput";
+			this.ButtonFileoutput.Text = "ファイル出力";
 			//
 			// rbtn_fileoutput_xls
 			//
 			this.rbtn_fileoutput_xls.Location = new System.Drawing.Point(260, 20);
 			this.rbtn_fileoutput_xls.Name = "rbtn_fileoutput_xls";
 			this.rbtn_fileoutput_xls.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_fileoutput_xls.Text = "Fileoutput xls";
+			this.rbtn_fileoutput_xls.Text = "Excel出力";
 			//
 			// lbl_printsetting_warn
 			//
 			this.LabelXlsWarning.Location = new System.Drawing.Point(8, 8);
 			this.LabelXlsWarning.Name = "lbl_printsetting_warn";
 			this.LabelXlsWarning.Size = new System.Drawing.Size(120, 20);
-			this.LabelXlsWarning.Text = "Printsetting warn";
+			this.LabelXlsWarning.Text = "印刷設定がありません";
 			//
 			// Panel1
 			//
@@ -630,7 +630,7 @@ namespace EvviZo
 			this.LabelXlsWarnToolTip.Location = new System.Drawing.Point(134, 8);
 			this.LabelXlsWarnToolTip.Name = "lbl_fileoutput_xls_warning";
 			this.LabelXlsWarnToolTip.Size = new System.Drawing.Size(120, 20);
-			this.LabelXlsWarnToolTip.Text = "Fileoutput xls warning";
+			this.LabelXlsWarnToolTip.Text = "";
 			//
 			// btn_back
 			//
@@ -638,14 +638,14 @@ namespace EvviZo
 			this.ButtonBackFromSearchForm.Name = "btn_back";
 			this.ButtonBackFromSearchForm.Size = new System.Drawing.Size(100, 30);
 			this.ButtonBackFromSearchForm.UseVisualStyleBackColor = true;
-			this.ButtonBackFromSearchForm.Text = "Back";
+			this.ButtonBackFromSearchForm.Text = "戻る";
 			//
 			// lbl_title
 			//
 			this.Label7.Location = new System.Drawing.Point(8, 8);
 			this.Label7.Name = "lbl_title";
 			this.Label7.Size = new System.Drawing.Size(120, 20);
-			this.Label7.Text = "Title";
+			this.Label7.Text = "";
 			//
 			// Panel2
 			//
@@ -667,7 +667,7 @@ namespace EvviZo
 			this.LabelSearchCount.Location = new System.Drawing.Point(8, 240);
 			this.LabelSearchCount.Name = "lbl_searchcount";
 			this.LabelSearchCount.Size = new System.Drawing.Size(120, 20);
-			this.LabelSearchCount.Text = "Searchcount";
+			this.LabelSearchCount.Text = "";
 			//
 			// Panel3
 			//
@@ -691,7 +691,7 @@ namespace EvviZo
 			this.ButtonDelCond1.Name = "btn_specified_del_1";
 			this.ButtonDelCond1.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDelCond1.UseVisualStyleBackColor = true;
-			this.ButtonDelCond1.Text = "Specified del 1";
+			this.ButtonDelCond1.Text = "削除";
 			//
 			// pnl_specified_add
 			//
@@ -708,14 +708,14 @@ namespace EvviZo
 			this.LabelSpecifiedOpen.Location = new System.Drawing.Point(8, 8);
 			this.LabelSpecifiedOpen.Name = "lbl_specified_open";
 			this.LabelSpecifiedOpen.Size = new System.Drawing.Size(120, 20);
-			this.LabelSpecifiedOpen.Text = "Specified open";
+			this.LabelSpecifiedOpen.Text = "開く";
 			//
 			// lbl_specified_open_cap
 			//
 			this.Label18.Location = new System.Drawing.Point(134, 8);
 			this.Label18.Name = "lbl_specified_open_cap";
 			this.Label18.Size = new System.Drawing.Size(120, 20);
-			this.Label18.Text = "Specified open cap";
+			this.Label18.Text = "登録条件";
 			//
 			// btn_specified_freq2
 			//
@@ -723,7 +723,7 @@ namespace EvviZo
 			this.ButtonSpecifiedFrequence2.Name = "btn_specified_freq2";
 			this.ButtonSpecifiedFrequence2.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSpecifiedFrequence2.UseVisualStyleBackColor = true;
-			this.ButtonSpecifiedFrequence2.Text = "Specified freq2";
+			this.ButtonSpecifiedFrequence2.Text = "よく使う条件2";
 			//
 			// btn_specified_freq1
 			//
@@ -731,7 +731,7 @@ namespace EvviZo
 			this.ButtonSpecifiedFrequence1.Name = "btn_specified_freq1";
 			this.ButtonSpecifiedFrequence1.Size = new System.Drawing.Size(100, 30);
 			this.ButtonSpecifiedFrequence1.UseVisualStyleBackColor = true;
-			this.ButtonSpecifiedFrequence1.Text = "Specified freq1";
+			this.ButtonSpecifiedFrequence1.Text = "よく使う条件1";
 			//
 			// FlowLayoutPanel1
 			//
@@ -758,7 +758,7 @@ namespace EvviZo
 			this.Button9.Name = "btn_specified_del_2";
 			this.Button9.Size = new System.Drawing.Size(100, 30);
 			this.Button9.UseVisualStyleBackColor = true;
-			this.Button9.Text = "Specified del 2";
+			this.Button9.Text = "削除";
 			//
 			// tbx_specified_word_2
 			//
@@ -771,7 +771,7 @@ namespace EvviZo
 			this.LabelSpecifiedCondition2.Location = new System.Drawing.Point(270, 8);
 			this.LabelSpecifiedCondition2.Name = "lbl_specified_cap_2";
 			this.LabelSpecifiedCondition2.Size = new System.Drawing.Size(120, 20);
-			this.LabelSpecifiedCondition2.Text = "Specified cap 2";
+			this.LabelSpecifiedCondition2.Text = "条件2";
 			//
 			// pnl_specified_3
 			//
@@ -788,7 +788,7 @@ namespace EvviZo
 			this.ButtonDelCond3.Name = "btn_specified_del_3";
 			this.ButtonDelCond3.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDelCond3.UseVisualStyleBackColor = true;
-			this.ButtonDelCond3.Text = "Specified del 3";
+			this.ButtonDelCond3.Text = "削除";
 			//
 			// tbx_specified_word_3
 			//
@@ -801,7 +801,7 @@ namespace EvviZo
 			this.LabelSpecifiedCondition3.Location = new System.Drawing.Point(270, 8);
 			this.LabelSpecifiedCondition3.Name = "lbl_specified_cap_3";
 			this.LabelSpecifiedCondition3.Size = new System.Drawing.Size(120, 20);
-			this.LabelSpecifiedCondition3.Text = "Specified cap 3";
+			this.LabelSpecifiedCondition3.Text = "条件3";
 			//
 			// pnl_specified_4
 			//
@@ -818,7 +818,7 @@ namespace EvviZo
 			this.ButtonDelCond4.Name = "btn_specified_del_4";
 			this.ButtonDelCond4.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDelCond4.UseVisualStyleBackColor = true;
-			this.ButtonDelCond4.Text = "Specified del 4";
+			this.ButtonDelCond4.Text = "削除";
 			//
 			// tbx_specified_word_4
 			//
@@ -831,7 +831,7 @@ namespace EvviZo
 			this.LabelSpecifiedCondition4.Location = new System.Drawing.Point(270, 8);
 			this.LabelSpecifiedCondition4.Name = "lbl_specified_cap_4";
 			this.LabelSpecifiedCondition4.Size = new System.Drawing.Size(120, 20);
-			this.LabelSpecifiedCondition4.Text = "Specified cap 4";
+			this.LabelSpecifiedCondition4.Text = "条件4";
 			//
 			// btn_specified_regist_cond
 			//
@@ -839,14 +839,14 @@ namespace EvviZo
 			this.ButtonRegisterCondition.Name = "btn_specified_regist_cond";
 			this.ButtonRegisterCondition.Size = new System.Drawing.Size(100, 30);
 			this.ButtonRegisterCondition.UseVisualStyleBackColor = true;
-			this.ButtonRegisterCondition.Text = "Specified regist cond";
+			this.ButtonRegisterCondition.Text = "条件登録";
 			//
 			// lbl_msg_cond_change
 			//
 			this.LabelMsgCondChange.Location = new System.Drawing.Point(114, 284);
 			this.LabelMsgCondChange.Name = "lbl_msg_cond_change";
 			this.LabelMsgCondChange.Size = new System.Drawing.Size(120, 20);
-			this.LabelMsgCondChange.Text = "Msg cond change";
+			this.LabelMsgCondChange.Text = "条件が変更されています";
 			//
 			// GroupBox1
 			//
@@ -861,21 +861,21 @@ namespace EvviZo
 			this.ButtonDummy.Name = "btn_dummy";
 			this.ButtonDummy.Size = new System.Drawing.Size(100, 30);
 			this.ButtonDummy.UseVisualStyleBackColor = true;
-			this.ButtonDummy.Text = "Dummy";
+			this.ButtonDummy.Text = "";
 			//
 			// cbx_tel_ignore_hyphon
 			//
 			this.GetWithoutHyphonTels.Location = new System.Drawing.Point(474, 44);
 			this.GetWithoutHyphonTels.Name = "cbx_tel_ignore_hyphon";
 			this.GetWithoutHyphonTels.Size = new System.Drawing.Size(140, 22);
-			this.GetWithoutHyphonTels.Text = "Tel ignore hyphon";
+			this.GetWithoutHyphonTels.Text = "電話番号のハイフンを無視";
 			//
 			// lbl_tel_ignore_hyphon
 			//
 			this.LabelTel2NoHyphonCapshion.Location = new System.Drawing.Point(620, 44);
 			this.LabelTel2NoHyphonCapshion.Name = "lbl_tel_ignore_hyphon";
 			this.LabelTel2NoHyphonCapshion.Size = new System.Drawing.Size(120, 20);
-			this.LabelTel2NoHyphonCapshion.Text = "Tel ignore hyphon";
+			this.LabelTel2NoHyphonCapshion.Text = "電話番号のハイフンを無視";
 			//
 			// Label4
 			//

@@ -47,7 +47,7 @@ namespace EvviZo
 			this.btn_ltab_account.Name = "btn_ltab_account";
 			this.btn_ltab_account.Size = new Size(90, 28);
 			this.btn_ltab_account.TabIndex = 0;
-			this.btn_ltab_account.Text = "ltab_account";
+			this.btn_ltab_account.Text = "会計";
 			this.btn_ltab_account.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_ltab_account);
 			//
@@ -57,7 +57,7 @@ namespace EvviZo
 			this.btn_ltab_speclist.Name = "btn_ltab_speclist";
 			this.btn_ltab_speclist.Size = new Size(90, 28);
 			this.btn_ltab_speclist.TabIndex = 1;
-			this.btn_ltab_speclist.Text = "ltab_speclist";
+			this.btn_ltab_speclist.Text = "明細一覧";
 			this.btn_ltab_speclist.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_ltab_speclist);
 			//
@@ -92,13 +92,13 @@ namespace EvviZo
 			// C1DockingTabPage4
 			//
 			this.C1DockingTabPage4.Name = "C1DockingTabPage4";
-			this.C1DockingTabPage4.Text = "C1DockingTabPage4";
+			this.C1DockingTabPage4.Text = "";
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage4);
 			//
 			// C1DockingTabPage5
 			//
 			this.C1DockingTabPage5.Name = "C1DockingTabPage5";
-			this.C1DockingTabPage5.Text = "C1DockingTabPage5";
+			this.C1DockingTabPage5.Text = "";
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage5);
 			//
 			// c1fg_specpend_today
@@ -115,7 +115,7 @@ namespace EvviZo
 			this.lbl_title.Name = "lbl_title";
 			this.lbl_title.Size = new Size(120, 20);
 			this.lbl_title.TabIndex = 6;
-			this.lbl_title.Text = "title";
+			this.lbl_title.Text = "";
 			this.lbl_title.AutoSize = false;
 			this.Controls.Add(this.lbl_title);
 			//
@@ -179,7 +179,7 @@ namespace EvviZo
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new Size(90, 28);
 			this.btn_dummy.TabIndex = 13;
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			this.btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_dummy);
 			//

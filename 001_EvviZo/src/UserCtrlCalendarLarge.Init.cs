@@ -165,7 +165,7 @@ namespace EvviZo
             this.lbl_header.Location = new System.Drawing.Point(0, 0);
             this.lbl_header.Name = "lbl_header";
             this.lbl_header.Size = new System.Drawing.Size(1183, 30);
-            this.lbl_header.Text = "Header";
+            this.lbl_header.Text = "";
             //
             // pnl_days_56
             //
@@ -178,7 +178,7 @@ namespace EvviZo
             this.LabelEx21.Location = new System.Drawing.Point(726, 8);
             this.LabelEx21.Name = "LabelEx21";
             this.LabelEx21.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx21.Text = "Ex21";
+            this.LabelEx21.Text = "";
             //
             // pnl_days_46
             //
@@ -191,7 +191,7 @@ namespace EvviZo
             this.LabelEx49.Location = new System.Drawing.Point(474, 94);
             this.LabelEx49.Name = "LabelEx49";
             this.LabelEx49.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx49.Text = "Ex49";
+            this.LabelEx49.Text = "";
             //
             // pnl_days_36
             //
@@ -204,7 +204,7 @@ namespace EvviZo
             this.LabelEx42.Location = new System.Drawing.Point(474, 140);
             this.LabelEx42.Name = "LabelEx42";
             this.LabelEx42.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx42.Text = "Ex42";
+            this.LabelEx42.Text = "";
             //
             // pnl_days_26
             //
@@ -217,7 +217,7 @@ namespace EvviZo
             this.LabelEx35.Location = new System.Drawing.Point(474, 186);
             this.LabelEx35.Name = "LabelEx35";
             this.LabelEx35.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx35.Text = "Ex35";
+            this.LabelEx35.Text = "";
             //
             // pnl_days_55
             //
@@ -230,7 +230,7 @@ namespace EvviZo
             this.LabelEx20.Location = new System.Drawing.Point(474, 232);
             this.LabelEx20.Name = "LabelEx20";
             this.LabelEx20.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx20.Text = "Ex20";
+            this.LabelEx20.Text = "";
             //
             // pnl_days_16
             //
@@ -243,7 +243,7 @@ namespace EvviZo
             this.LabelEx28.Location = new System.Drawing.Point(474, 278);
             this.LabelEx28.Name = "LabelEx28";
             this.LabelEx28.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx28.Text = "Ex28";
+            this.LabelEx28.Text = "";
             //
             // pnl_days_45
             //
@@ -256,7 +256,7 @@ namespace EvviZo
             this.LabelEx48.Location = new System.Drawing.Point(474, 324);
             this.LabelEx48.Name = "LabelEx48";
             this.LabelEx48.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx48.Text = "Ex48";
+            this.LabelEx48.Text = "";
             //
             // pnl_days_06
             //
@@ -282,7 +282,7 @@ namespace EvviZo
             this.LabelEx19.Location = new System.Drawing.Point(474, 416);
             this.LabelEx19.Name = "LabelEx19";
             this.LabelEx19.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx19.Text = "Ex19";
+            this.LabelEx19.Text = "";
             //
             // pnl_days_35
             //
@@ -295,14 +295,14 @@ namespace EvviZo
             this.LabelEx41.Location = new System.Drawing.Point(474, 462);
             this.LabelEx41.Name = "LabelEx41";
             this.LabelEx41.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx41.Text = "Ex41";
+            this.LabelEx41.Text = "";
             //
             // lbl_sat
             //
             this.lbl_sat.Location = new System.Drawing.Point(1014, 60);
             this.lbl_sat.Name = "lbl_sat";
             this.lbl_sat.Size = new System.Drawing.Size(170, 29);
-            this.lbl_sat.Text = "Sat";
+            this.lbl_sat.Text = "土";
             //
             // pnl_days_44
             //
@@ -315,7 +315,7 @@ namespace EvviZo
             this.LabelEx47.Location = new System.Drawing.Point(474, 508);
             this.LabelEx47.Name = "LabelEx47";
             this.LabelEx47.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx47.Text = "Ex47";
+            this.LabelEx47.Text = "";
             //
             // pnl_days_53
             //
@@ -328,7 +328,7 @@ namespace EvviZo
             this.LabelEx18.Location = new System.Drawing.Point(474, 554);
             this.LabelEx18.Name = "LabelEx18";
             this.LabelEx18.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx18.Text = "Ex18";
+            this.LabelEx18.Text = "";
             //
             // pnl_days_25
             //
@@ -341,7 +341,7 @@ namespace EvviZo
             this.LabelEx34.Location = new System.Drawing.Point(474, 600);
             this.LabelEx34.Name = "LabelEx34";
             this.LabelEx34.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx34.Text = "Ex34";
+            this.LabelEx34.Text = "";
             //
             // pnl_days_05
             //
@@ -367,7 +367,7 @@ namespace EvviZo
             this.LabelEx40.Location = new System.Drawing.Point(474, 692);
             this.LabelEx40.Name = "LabelEx40";
             this.LabelEx40.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx40.Text = "Ex40";
+            this.LabelEx40.Text = "";
             //
             // pnl_days_52
             //
@@ -380,7 +380,7 @@ namespace EvviZo
             this.LabelEx17.Location = new System.Drawing.Point(474, 738);
             this.LabelEx17.Name = "LabelEx17";
             this.LabelEx17.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx17.Text = "Ex17";
+            this.LabelEx17.Text = "";
             //
             // pnl_days_43
             //
@@ -399,14 +399,14 @@ namespace EvviZo
             this.LabelEx27.Location = new System.Drawing.Point(8, 830);
             this.LabelEx27.Name = "LabelEx27";
             this.LabelEx27.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx27.Text = "Ex27";
+            this.LabelEx27.Text = "";
             //
             // lbl_fri
             //
             this.lbl_fri.Location = new System.Drawing.Point(845, 60);
             this.lbl_fri.Name = "lbl_fri";
             this.lbl_fri.Size = new System.Drawing.Size(170, 29);
-            this.lbl_fri.Text = "Fri";
+            this.lbl_fri.Text = "金";
             //
             // pnl_days_51
             //
@@ -425,7 +425,7 @@ namespace EvviZo
             this.LabelEx33.Location = new System.Drawing.Point(474, 876);
             this.LabelEx33.Name = "LabelEx33";
             this.LabelEx33.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx33.Text = "Ex33";
+            this.LabelEx33.Text = "";
             //
             // pnl_days_50
             //
@@ -438,7 +438,7 @@ namespace EvviZo
             this.LabelEx15.Location = new System.Drawing.Point(474, 922);
             this.LabelEx15.Name = "LabelEx15";
             this.LabelEx15.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx15.Text = "Ex15";
+            this.LabelEx15.Text = "";
             //
             // pnl_days_42
             //
@@ -457,7 +457,7 @@ namespace EvviZo
             this.LabelEx39.Location = new System.Drawing.Point(8, 1014);
             this.LabelEx39.Name = "LabelEx39";
             this.LabelEx39.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx39.Text = "Ex39";
+            this.LabelEx39.Text = "";
             //
             // pnl_days_04
             //
@@ -477,7 +477,7 @@ namespace EvviZo
             this.lbl_thu.Location = new System.Drawing.Point(676, 60);
             this.lbl_thu.Name = "lbl_thu";
             this.lbl_thu.Size = new System.Drawing.Size(170, 29);
-            this.lbl_thu.Text = "Thu";
+            this.lbl_thu.Text = "木";
             //
             // pnl_days_41
             //
@@ -490,7 +490,7 @@ namespace EvviZo
             this.LabelEx44.Location = new System.Drawing.Point(474, 1060);
             this.LabelEx44.Name = "LabelEx44";
             this.LabelEx44.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx44.Text = "Ex44";
+            this.LabelEx44.Text = "";
             //
             // pnl_days_14
             //
@@ -503,7 +503,7 @@ namespace EvviZo
             this.LabelEx26.Location = new System.Drawing.Point(474, 1106);
             this.LabelEx26.Name = "LabelEx26";
             this.LabelEx26.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx26.Text = "Ex26";
+            this.LabelEx26.Text = "";
             //
             // pnl_days_40
             //
@@ -516,7 +516,7 @@ namespace EvviZo
             this.LabelEx43.Location = new System.Drawing.Point(474, 1152);
             this.LabelEx43.Name = "LabelEx43";
             this.LabelEx43.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx43.Text = "Ex43";
+            this.LabelEx43.Text = "";
             //
             // pnl_days_32
             //
@@ -529,7 +529,7 @@ namespace EvviZo
             this.LabelEx38.Location = new System.Drawing.Point(474, 1198);
             this.LabelEx38.Name = "LabelEx38";
             this.LabelEx38.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx38.Text = "Ex38";
+            this.LabelEx38.Text = "";
             //
             // pnl_days_23
             //
@@ -542,7 +542,7 @@ namespace EvviZo
             this.LabelEx32.Location = new System.Drawing.Point(474, 1244);
             this.LabelEx32.Name = "LabelEx32";
             this.LabelEx32.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx32.Text = "Ex32";
+            this.LabelEx32.Text = "";
             //
             // pnl_days_03
             //
@@ -562,7 +562,7 @@ namespace EvviZo
             this.lbl_wed.Location = new System.Drawing.Point(507, 60);
             this.lbl_wed.Name = "lbl_wed";
             this.lbl_wed.Size = new System.Drawing.Size(170, 29);
-            this.lbl_wed.Text = "Wed";
+            this.lbl_wed.Text = "水";
             //
             // pnl_days_31
             //
@@ -575,7 +575,7 @@ namespace EvviZo
             this.LabelEx37.Location = new System.Drawing.Point(474, 1336);
             this.LabelEx37.Name = "LabelEx37";
             this.LabelEx37.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx37.Text = "Ex37";
+            this.LabelEx37.Text = "";
             //
             // pnl_days_02
             //
@@ -601,7 +601,7 @@ namespace EvviZo
             this.LabelEx36.Location = new System.Drawing.Point(474, 1428);
             this.LabelEx36.Name = "LabelEx36";
             this.LabelEx36.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx36.Text = "Ex36";
+            this.LabelEx36.Text = "";
             //
             // pnl_days_22
             //
@@ -614,7 +614,7 @@ namespace EvviZo
             this.LabelEx31.Location = new System.Drawing.Point(474, 1474);
             this.LabelEx31.Name = "LabelEx31";
             this.LabelEx31.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx31.Text = "Ex31";
+            this.LabelEx31.Text = "";
             //
             // pnl_days_13
             //
@@ -627,14 +627,14 @@ namespace EvviZo
             this.LabelEx25.Location = new System.Drawing.Point(474, 1520);
             this.LabelEx25.Name = "LabelEx25";
             this.LabelEx25.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx25.Text = "Ex25";
+            this.LabelEx25.Text = "";
             //
             // lbl_tue
             //
             this.lbl_tue.Location = new System.Drawing.Point(338, 60);
             this.lbl_tue.Name = "lbl_tue";
             this.lbl_tue.Size = new System.Drawing.Size(170, 29);
-            this.lbl_tue.Text = "Tue";
+            this.lbl_tue.Text = "火";
             //
             // pnl_days_21
             //
@@ -647,14 +647,14 @@ namespace EvviZo
             this.LabelEx30.Location = new System.Drawing.Point(474, 1566);
             this.LabelEx30.Name = "LabelEx30";
             this.LabelEx30.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx30.Text = "Ex30";
+            this.LabelEx30.Text = "";
             //
             // lbl_mon
             //
             this.lbl_mon.Location = new System.Drawing.Point(169, 60);
             this.lbl_mon.Name = "lbl_mon";
             this.lbl_mon.Size = new System.Drawing.Size(170, 29);
-            this.lbl_mon.Text = "Mon";
+            this.lbl_mon.Text = "月";
             //
             // pnl_days_20
             //
@@ -667,7 +667,7 @@ namespace EvviZo
             this.LabelEx29.Location = new System.Drawing.Point(474, 1612);
             this.LabelEx29.Name = "LabelEx29";
             this.LabelEx29.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx29.Text = "Ex29";
+            this.LabelEx29.Text = "";
             //
             // pnl_days_12
             //
@@ -680,7 +680,7 @@ namespace EvviZo
             this.LabelEx24.Location = new System.Drawing.Point(474, 1658);
             this.LabelEx24.Name = "LabelEx24";
             this.LabelEx24.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx24.Text = "Ex24";
+            this.LabelEx24.Text = "";
             //
             // pnl_days_00
             //
@@ -700,7 +700,7 @@ namespace EvviZo
             this.lbl_sun.Location = new System.Drawing.Point(0, 60);
             this.lbl_sun.Name = "lbl_sun";
             this.lbl_sun.Size = new System.Drawing.Size(170, 29);
-            this.lbl_sun.Text = "Sun";
+            this.lbl_sun.Text = "日";
             //
             // pnl_days_10
             //
@@ -713,7 +713,7 @@ namespace EvviZo
             this.LabelEx22.Location = new System.Drawing.Point(474, 1750);
             this.LabelEx22.Name = "LabelEx22";
             this.LabelEx22.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx22.Text = "Ex22";
+            this.LabelEx22.Text = "";
             //
             // pnl_days_11
             //
@@ -726,28 +726,28 @@ namespace EvviZo
             this.LabelEx23.Location = new System.Drawing.Point(474, 1796);
             this.LabelEx23.Name = "LabelEx23";
             this.LabelEx23.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx23.Text = "Ex23";
+            this.LabelEx23.Text = "";
             //
             // LabelEx46
             //
             this.LabelEx46.Location = new System.Drawing.Point(600, 1796);
             this.LabelEx46.Name = "LabelEx46";
             this.LabelEx46.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx46.Text = "Ex46";
+            this.LabelEx46.Text = "";
             //
             // LabelEx16
             //
             this.LabelEx16.Location = new System.Drawing.Point(726, 1796);
             this.LabelEx16.Name = "LabelEx16";
             this.LabelEx16.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx16.Text = "Ex16";
+            this.LabelEx16.Text = "";
             //
             // LabelEx45
             //
             this.LabelEx45.Location = new System.Drawing.Point(8, 1842);
             this.LabelEx45.Name = "LabelEx45";
             this.LabelEx45.Size = new System.Drawing.Size(120, 20);
-            this.LabelEx45.Text = "Ex45";
+            this.LabelEx45.Text = "";
             //
             // pnl_days_01
             //
@@ -771,7 +771,7 @@ namespace EvviZo
             this.btn_prevmonth.Name = "btn_prevmonth";
             this.btn_prevmonth.Size = new System.Drawing.Size(60, 28);
             this.btn_prevmonth.UseVisualStyleBackColor = true;
-            this.btn_prevmonth.Text = "Prevmonth";
+            this.btn_prevmonth.Text = "前月";
             //
             // btn_nextmonth
             //
@@ -779,7 +779,7 @@ namespace EvviZo
             this.btn_nextmonth.Name = "btn_nextmonth";
             this.btn_nextmonth.Size = new System.Drawing.Size(60, 28);
             this.btn_nextmonth.UseVisualStyleBackColor = true;
-            this.btn_nextmonth.Text = "Nextmonth";
+            this.btn_nextmonth.Text = "翌月";
             //
             // btn_today
             //
@@ -787,7 +787,7 @@ namespace EvviZo
             this.btn_today.Name = "btn_today";
             this.btn_today.Size = new System.Drawing.Size(60, 28);
             this.btn_today.UseVisualStyleBackColor = true;
-            this.btn_today.Text = "Today";
+            this.btn_today.Text = "今日";
             //
             // Timer1
             //
@@ -804,7 +804,7 @@ namespace EvviZo
             this._cals_cells_needs_init.Name = "cals_cells_needs_init";
             this._cals_cells_needs_init.Size = new System.Drawing.Size(100, 30);
             this._cals_cells_needs_init.UseVisualStyleBackColor = true;
-            this._cals_cells_needs_init.Text = "Cals cells needs init";
+            this._cals_cells_needs_init.Text = "";
             //
             // RepeatButton
             //
@@ -812,7 +812,7 @@ namespace EvviZo
             this._RepeatButton.Name = "RepeatButton";
             this._RepeatButton.Size = new System.Drawing.Size(100, 30);
             this._RepeatButton.UseVisualStyleBackColor = true;
-            this._RepeatButton.Text = "Repeat Button";
+            this._RepeatButton.Text = "繰り返し";
             //
             // UserCtrlCalendarLarge
             //
