@@ -8,7 +8,7 @@ namespace g
 
         internal static string Apostrophe()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564324, 32);
+            return "'";
         }
 
         internal static string CSR
@@ -18,397 +18,397 @@ namespace g
 
         internal static string ComPortMissingCaption()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564388, 32);
+            return "確認";
         }
 
         internal static string ComPortMissingMessage()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564420, 32);
+            return "リーダライタのCOMポートが設定されていません。";
         }
 
         internal static string ComPortPrefix()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564452, 32);
+            return "COM";
         }
 
         internal static string Count_Cust_Start
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564484, 32); }
+            get { return "SELECT COUNT(*) FROM "; }
         }
 
         internal static string Count_Cust_Where
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564516, 32); }
+            get { return " WHERE 1 = 1"; }
         }
 
         internal static string Cust_State_Sql_Param
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564548, 32); }
+            get { return " AND DEL_FLG = 0"; }
         }
 
         internal static string D_Param
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564580, 32); }
+            get { return "D"; }
         }
 
         internal static string Date_Err
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564612, 32); }
+            get { return "年は1950年から2050年までの範囲で入力してください。"; }
         }
 
         internal static string Date_Err_End
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564644, 32); }
+            get { return "」の形式で入力してください。"; }
         }
 
         internal static string Date_Err_Fm
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564676, 32); }
+            get { return "yyyy/MM"; }
         }
 
         internal static string Date_Err_Fm_Cal
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564708, 32); }
+            get { return "yyyy/M"; }
         }
 
         internal static string Date_Err_Middle
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564740, 32); }
+            get { return "」または「"; }
         }
 
         internal static string Date_Err_Tilte
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 564772, 32); }
+            get { return "日付の形式が正しくありません。「"; }
         }
 
         internal static object DbBoolColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564804, 32);
+            return "IS_ENABLED";
         }
 
         internal static object DbFlagColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564836, 32);
+            return "USE_FLG";
         }
 
         internal static string DbStringColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564868, 32);
+            return "COM_PORT";
         }
 
         internal static object DbTextColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564900, 32);
+            return "SETTING_TEXT";
         }
 
         internal static object DbTextColumnB()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564932, 32);
+            return "SETTING_TEXT2";
         }
 
         internal static object DeadLostColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564964, 32);
+            return "dead";
         }
 
         internal static string DeadLostDefault()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 564996, 32);
+            return "死亡";
         }
 
         internal static string Decimal_Format
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565028, 32); }
+            get { return "#,##0"; }
         }
 
         internal static object DefaultCoordFolder()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565060, 32);
+            return "VFILE\\";
         }
 
         internal static string Error_Title
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565092, 32); }
+            get { return "エラーが発生しました。\r\n"; }
         }
 
         internal static string Export_Font
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565124, 32); }
+            get { return "ＭＳ ゴシック"; }
         }
 
         internal static object FirstFlagFilter()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565156, 32);
+            return "SETTING_NO = 1";
         }
 
         internal static string FlagKeyName()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565188, 32);
+            return "USE";
         }
 
         internal static object FlagValueColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565220, 32);
+            return "SETTING_FLG";
         }
 
         internal static object IntSettingOneColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565252, 32);
+            return "SETTING_INT1";
         }
 
         internal static object IntSettingThreeColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565284, 32);
+            return "SETTING_INT3";
         }
 
         internal static object IntSettingTwoColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565316, 32);
+            return "SETTING_INT2";
         }
 
         internal static string KeyValueSeparator()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565348, 32);
+            return "=";
         }
 
         internal static string Kind_Code_Column
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565380, 32); }
+            get { return "KIND_CODE"; }
         }
 
         internal static string Kind_Lower_Limit
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565412, 32); }
+            get { return "その他"; }
         }
 
         internal static string Kind_Name_Column
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565444, 32); }
+            get { return "KIND_NAME"; }
         }
 
         internal static string Kind_Sort
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565476, 32); }
+            get { return "KIND_CODE"; }
         }
 
         internal static string LineBreak()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565508, 32);
+            return "\r\n";
         }
 
         internal static string OutputModeA()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565540, 32);
+            return "1";
         }
 
         internal static string OutputModeB()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565572, 32);
+            return "2";
         }
 
         internal static string OutputModeC()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565604, 32);
+            return "3";
         }
 
         internal static object OutputModeColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565636, 32);
+            return "OUTPUT_MODE";
         }
 
         internal static string OutputModeD()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565668, 32);
+            return "4";
         }
 
         internal static string PathKeyName()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565700, 32);
+            return "PATH";
         }
 
         internal static string PathSeparator()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565732, 32);
+            return "\\";
         }
 
         internal static object PendingUpdateColumn()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565764, 32);
+            return "UPDATE_MODE";
         }
 
         internal static string Question
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 565796, 32); }
+            get { return "確認"; }
         }
 
         internal static string RegistryKeyPath()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565828, 32);
+            return "DEVICE";
         }
 
         internal static string RegistryValueName()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565860, 32);
+            return "USE_DEVICE";
         }
 
         internal static object SecondFlagFilter()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565892, 32);
+            return "SETTING_NO = 2";
         }
 
         internal static string SectionStart()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565924, 32);
+            return "[";
         }
 
         internal static object SelectAllFromPrefix()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565956, 32);
+            return "SELECT * FROM ";
         }
 
         internal static object SelectSettingTextPrefix()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 565988, 32);
+            return "EXEC SP_MST_SYSTEM_SELECT '";
         }
 
         internal static string SettingBlockAHeader()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566020, 32);
+            return "[REGIUS]";
         }
 
         internal static string SettingBlockBHeader()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566052, 32);
+            return "[VITACR]";
         }
 
         internal static string SettingBlockCHeader()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566084, 32);
+            return "[CARESTREAM]";
         }
 
         internal static string SettingLinesHeader()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566116, 32);
+            return "[VFILE]";
         }
 
         internal static string Sql_CalE_EndString
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566148, 32); }
+            get { return "/"; }
         }
 
         internal static string Sql_CalE_EndString01
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566180, 32); }
+            get { return "/01"; }
         }
 
         internal static string Sql_Date_DateDBFormat
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566212, 32); }
+            get { return "yyyy/MM/dd"; }
         }
 
         internal static string Sql_Date_DateDBFormatForCal
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566244, 32); }
+            get { return "yyyy/M/d"; }
         }
 
         internal static string Sql_Exist_Row_End
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566276, 32); }
+            get { return ";"; }
         }
 
         internal static string Sql_Exist_Token
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566308, 32); }
+            get { return "-"; }
         }
 
         internal static string Sql_Select_Kind_Param
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566340, 32); }
+            get { return " FROM "; }
         }
 
         internal static string Sql_Select_Kind_Param02
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566372, 32); }
+            get { return " P"; }
         }
 
         internal static string Sql_Select_Kind_Param03
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566404, 32); }
+            get { return " LEFT JOIN (SELECT "; }
         }
 
         internal static string Sql_Select_Kind_Param04
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566436, 32); }
+            get { return ", KIND_NAME FROM "; }
         }
 
         internal static string Sql_Select_Kind_Param05
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566468, 32); }
+            get { return ") K"; }
         }
 
         internal static string Sql_Select_Kind_Param06
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566500, 32); }
+            get { return " ON P.KIND = K.KIND_CODE"; }
         }
 
         internal static string Sql_Select_Max_Csno
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566532, 32); }
+            get { return "SELECT MAX(CSNO) FROM "; }
         }
 
         internal static string Sql_Select_Row_Start
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566564, 32); }
+            get { return "SELECT DISTINCT P.KIND AS KIND_CODE, K.KIND_NAME AS KIND_NAME"; }
         }
 
         internal static string Sql_Update_Row_End
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566596, 32); }
+            get { return "';"; }
         }
 
         internal static string Sql_Update_Row_Middle
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566628, 32); }
+            get { return " SET CSNO = '"; }
         }
 
         internal static string Sql_Update_Row_Start
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566660, 32); }
+            get { return "UPDATE "; }
         }
 
         internal static string Sql_Year_EndString
         {
-            get { return ((System.Text.Encoding)trx).GetString((byte[])trw, 566692, 32); }
+            get { return "/01/01"; }
         }
 
         internal static string TrueValueA()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566724, 32);
+            return "1";
         }
 
         internal static string TrueValueB()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566756, 32);
+            return "TRUE";
         }
 
         internal static string TrueValueC()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566788, 32);
+            return "True";
         }
 
         internal static string TrueValueD()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566820, 32);
+            return "true";
         }
 
         internal static object UpdateModeSuffix()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566852, 32);
+            return " SET UPDATE_MODE = 2";
         }
 
         internal static object UpdatePrefix()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 566884, 32);
+            return "UPDATE ";
         }
 
         internal static object aaaa()
@@ -12263,7 +12263,7 @@ namespace g
 
         internal static object ConnectMethodCapWord()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 642756, 32);
+            return "別の接続方法に切り替える";
         }
 
         internal static object aack()
@@ -25298,7 +25298,7 @@ namespace g
 
         internal static object PointFormat()
         {
-            return ((System.Text.Encoding)trx).GetString((byte[])trw, 726180, 32);
+            return "#,0";
         }
 
         internal static string aawj()

@@ -115,27 +115,13 @@ namespace w
         // The clinic option row enables the F12 function; without the column it stays off.
         internal static bool IsF12FunctionEnabled()
         {
-            LoadClinicOptionFromDB();
-            DataTable table = ag.ё.GetOptionTable();
-            string column = Conversions.ToString(global::g.kk.gocd());
-            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
-            {
-                return false;
-            }
-            return Conversions.ToBoolean(table.Rows[0][column]);
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.gocd()));
         }
 
         // The clinic option row says whether the Petcone (Aqua receipt) link is used; without the column it is not.
         internal static bool IsUsePetcone()
         {
-            LoadClinicOptionFromDB();
-            DataTable table = ag.ё.GetOptionTable();
-            string column = Conversions.ToString(global::g.kk.gocf());
-            if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
-            {
-                return false;
-            }
-            return Conversions.ToBoolean(table.Rows[0][column]);
+            return ClinicOptionFlag(Conversions.ToString(global::g.kk.gocf()));
         }
 
         // The accounting screens' names for clinic options (DialogAccountCertificate reads them as SystemSetting):

@@ -76,79 +76,79 @@ namespace App.Settings
 
         internal static readonly string A = Conversions.ToString(ResourceStrings.bzaa());
 
-        internal static readonly string ASTERISK = Conversions.ToString(ResourceStrings.bzab());
+        internal const string ASTERISK = "SELECT * FROM ";
 
         internal static readonly string B = Conversions.ToString(ResourceStrings.bzac());
 
-        internal static readonly string BRK1 = Conversions.ToString(ResourceStrings.bzad());
+        internal const string BRK1 = "――――――――――――――――――――\r\n";
 
         internal static readonly string C = Conversions.ToString(ResourceStrings.bzae());
 
         internal static readonly string c = Conversions.ToString(ResourceStrings.bzaf());
 
-        internal static readonly string COL_APP_BINDINGS = Conversions.ToString(ResourceStrings.bzag());
+        internal const string COL_APP_BINDINGS = "APP_BINDINGS";
 
-        internal static readonly string COL_COND_ID = Conversions.ToString(ResourceStrings.bzah());
+        internal const string COL_COND_ID = "COND_ID";
 
-        internal static readonly string COL_COND_VALID = Conversions.ToString(ResourceStrings.bzai());
+        internal const string COL_COND_VALID = "COND_VALID";
 
-        internal static readonly string COL_COOPERATE = Conversions.ToString(ResourceStrings.bzaj());
+        internal const string COL_COOPERATE = "is_use_insurance";
 
-        internal static readonly string COL_DEC_ID = Conversions.ToString(ResourceStrings.bzak());
+        internal const string COL_DEC_ID = "DEC_ID";
 
-        internal static readonly string COL_DIETARY = Conversions.ToString(ResourceStrings.bzal());
+        internal const string COL_DIETARY = "cmn_dietary";
 
-        internal static readonly string COL_EVAL = Conversions.ToString(ResourceStrings.bzam());
+        internal const string COL_EVAL = "EVAL";
 
-        internal static readonly string COL_EVAL_ANNO = Conversions.ToString(ResourceStrings.bzan());
+        internal const string COL_EVAL_ANNO = "EVAL_ANNO";
 
-        internal static readonly string COL_FEEDLOT = Conversions.ToString(ResourceStrings.bzao());
+        internal const string COL_FEEDLOT = "cmn_feedlot";
 
-        internal static readonly string COL_FINDING = Conversions.ToString(ResourceStrings.bzap());
+        internal const string COL_FINDING = "FINDING";
 
-        internal static readonly string COL_FOOD = Conversions.ToString(ResourceStrings.bzaq());
+        internal const string COL_FOOD = "cmn_likefood";
 
-        internal static readonly string COL_INS_ID = Conversions.ToString(ResourceStrings.bzar());
+        internal const string COL_INS_ID = "Ins_No";
 
-        internal static readonly string COL_IS_DB_RESET = Conversions.ToString(ResourceStrings.bzas());
+        internal const string COL_IS_DB_RESET = "IS_DB_RESET";
 
-        internal static readonly string COL_KINSI_P_PRICE = Conversions.ToString(ResourceStrings.bzat());
+        internal const string COL_KINSI_P_PRICE = "KINSI_P_PRICE";
 
-        internal static readonly string COL_KINSI_PRICE_2 = Conversions.ToString(ResourceStrings.bzau());
+        internal const string COL_KINSI_PRICE_2 = "KINSI_PRICE_2";
 
-        internal static readonly string COL_MSG = Conversions.ToString(ResourceStrings.bzav());
+        internal const string COL_MSG = "MSG";
 
-        internal static readonly string COL_NAME = Conversions.ToString(ResourceStrings.bzaw());
+        internal const string COL_NAME = "name";
 
-        internal static readonly string COL_NONEPRT_COUNT = Conversions.ToString(ResourceStrings.bzax());
+        internal const string COL_NONEPRT_COUNT = "NONEPRT_COUNT";
 
-        internal static readonly string COL_PET_KIND_ID = Conversions.ToString(ResourceStrings.bzay());
+        internal const string COL_PET_KIND_ID = "pet_kind_id = ";
 
-        internal static readonly string COL_PLAN_CODE = Conversions.ToString(ResourceStrings.bzaz());
+        internal const string COL_PLAN_CODE = "Plan_Code";
 
-        internal static readonly string COL_POST_PRINT_FLG = Conversions.ToString(ResourceStrings.bzba());
+        internal const string COL_POST_PRINT_FLG = "POST_PRINT_FLG";
 
-        internal static readonly string COL_PRT_MSG = Conversions.ToString(ResourceStrings.bzbb());
+        internal const string COL_PRT_MSG = "PRT_MSG";
 
-        internal static readonly string COL_RETRY = Conversions.ToString(ResourceStrings.bzbc());
+        internal const string COL_RETRY = "RETRY";
 
-        internal static readonly string COL_SEND_INFO = Conversions.ToString(ResourceStrings.bzbd());
+        internal const string COL_SEND_INFO = "SEND_INFO";
 
-        internal static readonly string COL_TIMEOUT = Conversions.ToString(ResourceStrings.bzbe());
+        internal const string COL_TIMEOUT = "TIMEOUT";
 
-        internal static readonly string COL_WEB_APP = Conversions.ToString(ResourceStrings.bzbf());
+        internal const string COL_WEB_APP = "is_use_web";
 
         internal static readonly string D = Conversions.ToString(ResourceStrings.bzbg());
 
         internal static readonly string d = Conversions.ToString(ResourceStrings.bzbh());
 
-        internal static readonly string DEF_IN_APP_CHETES = Conversions.ToString(ResourceStrings.bzbi());
+        internal const string DEF_IN_APP_CHETES = "0";
 
-        internal static readonly string DEF_IN_APP_RGT = Conversions.ToString(ResourceStrings.bzbj());
+        internal const string DEF_IN_APP_RGT = "0";
 
-        internal static readonly string DIVED_SIDE = Conversions.ToString(ResourceStrings.bzbk());
+        internal const string DIVED_SIDE = "SIDE";
 
-        internal static readonly string DIVED_SIDEKAKAKU = Conversions.ToString(ResourceStrings.bzbl());
+        internal const string DIVED_SIDEKAKAKU = "SIDEKAKAKU";
 
         internal static readonly string E = Conversions.ToString(ResourceStrings.bzbm());
 
@@ -164,63 +164,63 @@ namespace App.Settings
 
         internal static readonly string i = Conversions.ToString(ResourceStrings.bzbs());
 
-        internal static readonly string IN_APP_CHETES = Conversions.ToString(ResourceStrings.bzbt());
+        internal const string IN_APP_CHETES = "IN_APP_CHETES";
 
-        internal static readonly string IN_APP_CHT_SEQ = Conversions.ToString(ResourceStrings.bzbu());
+        internal const string IN_APP_CHT_SEQ = "IN_APP_CHT_SEQ";
 
-        internal static readonly string IN_APP_RETRY = Conversions.ToString(ResourceStrings.bzbv());
+        internal const string IN_APP_RETRY = "IN_APP_RETRY";
 
-        internal static readonly string IN_APP_RGT = Conversions.ToString(ResourceStrings.bzbw());
+        internal const string IN_APP_RGT = "IN_APP_RGT";
 
-        internal static readonly string IN_APP_TIMEOUT = Conversions.ToString(ResourceStrings.bzbx());
+        internal const string IN_APP_TIMEOUT = "IN_APP_TIMEOUT";
 
         internal static readonly string j = Conversions.ToString(ResourceStrings.bzby());
 
         internal static readonly string k = Conversions.ToString(ResourceStrings.bzbz());
 
-        internal static readonly string KindCode = Conversions.ToString(ResourceStrings.bzca());
+        internal const string KindCode = "KIND_CODE";
 
         internal static readonly string L = Conversions.ToString(ResourceStrings.bzcb());
 
         internal static readonly string l = Conversions.ToString(ResourceStrings.bzcc());
 
-        internal static readonly string LMT_STATE_ERROR = Conversions.ToString(ResourceStrings.bzcd());
+        internal const string LMT_STATE_ERROR = "ERROR";
 
-        internal static readonly string LMT_STATE_NG = Conversions.ToString(ResourceStrings.bzce());
+        internal const string LMT_STATE_NG = "NG";
 
-        internal static readonly string LMT_STATE_WARNING = Conversions.ToString(ResourceStrings.bzcf());
+        internal const string LMT_STATE_WARNING = "WARNING";
 
-        internal static readonly string LMTTYPE_VFMENT_KAIHI = Conversions.ToString(ResourceStrings.bzcg());
+        internal const string LMTTYPE_VFMENT_KAIHI = "KAIHI";
 
-        internal static readonly string LMTTYPE_VFMENT_SYOHIN = Conversions.ToString(ResourceStrings.bzch());
+        internal const string LMTTYPE_VFMENT_SYOHIN = "SYOHIN";
 
-        internal static readonly string LMTTYPE_VFMENT_TAIKA = Conversions.ToString(ResourceStrings.bzci());
+        internal const string LMTTYPE_VFMENT_TAIKA = "TAIKA";
 
         internal static readonly string M = Conversions.ToString(ResourceStrings.bzcj());
 
         internal static readonly string m = Conversions.ToString(ResourceStrings.bzck());
 
-        internal static readonly string MainTableName = Conversions.ToString(ResourceStrings.bzcl());
+        internal const string MainTableName = "MST_DEVICE_SETTING";
 
-        internal static readonly string MODEL = Conversions.ToString(ResourceStrings.bzcm());
+        internal const string MODEL = "MODEL";
 
-        internal static readonly string MST_DIM_DATA = Conversions.ToString(ResourceStrings.bzcn());
+        internal const string MST_DIM_DATA = "MST_DIM_DATA";
 
-        internal static readonly string MST_MAIL_ALERT_SETTING = Conversions.ToString(ResourceStrings.bzco());
+        internal const string MST_MAIL_ALERT_SETTING = "MST_MAIL_ALERT_SETTING";
 
-        internal static readonly string MST_NYUBU = Conversions.ToString(ResourceStrings.bzcp());
+        internal const string MST_NYUBU = "MST_NYUBU";
 
-        internal static readonly string MST_NYUBU_DETAIL = Conversions.ToString(ResourceStrings.bzcq());
+        internal const string MST_NYUBU_DETAIL = "MST_NYUBU_DETAIL";
 
-        internal static readonly string MST_RECORD_COUNT = Conversions.ToString(ResourceStrings.bzcr());
+        internal const string MST_RECORD_COUNT = "MST_RECORD_COUNT";
 
-        internal static readonly string MST_SYOHIZEI_EXPLANATION = Conversions.ToString(ResourceStrings.bzcs());
+        internal const string MST_SYOHIZEI_EXPLANATION = "MST_SYOHIZEI_EXPLANATION";
 
-        internal static readonly string MST_VERSION = Conversions.ToString(ResourceStrings.bzct());
+        internal const string MST_VERSION = "MST_VERSION";
 
-        internal static readonly string MST_ZAIKO = Conversions.ToString(ResourceStrings.bzcu());
+        internal const string MST_ZAIKO = "MST_ZAIKO";
 
-        internal static readonly string MST_ZEI = Conversions.ToString(ResourceStrings.bzcv());
+        internal const string MST_ZEI = "MST_ZEI";
 
         internal static readonly string n = Conversions.ToString(ResourceStrings.bzcw());
 
@@ -274,11 +274,11 @@ namespace App.Settings
 
         internal static readonly string p = Conversions.ToString(ResourceStrings.bzdv());
 
-        internal static readonly string PD_COSTCALC_METHOD = Conversions.ToString(ResourceStrings.bzdw());
+        internal const string PD_COSTCALC_METHOD = "COSTCALC_METHOD";
 
-        internal static readonly string PD_GRIDPG = Conversions.ToString(ResourceStrings.bzdx());
+        internal const string PD_GRIDPG = "GRIDPG";
 
-        internal static readonly string PD_GRIDPG_PWD = Conversions.ToString(ResourceStrings.bzdy());
+        internal const string PD_GRIDPG_PWD = "GRIDPG_PWD";
 
         // The "yes" value of the karte's flag columns (shown, printed, yes/no choice): its callers compare it with integers.
         internal static readonly int ph = 1;
@@ -313,31 +313,31 @@ namespace App.Settings
 
         internal static readonly string r = Conversions.ToString(ResourceStrings.bzeo());
 
-        internal static readonly string REG_GROUP_NAME_WINDOW = Conversions.ToString(ResourceStrings.bzep());
+        internal const string REG_GROUP_NAME_WINDOW = "WINDOW";
 
-        internal static readonly string REG_KEY = Conversions.ToString(ResourceStrings.bzeq());
+        internal const string REG_KEY = "SETTING";
 
-        internal static readonly string REG_NAME_HANDY_START_PAGE = Conversions.ToString(ResourceStrings.bzer());
+        internal const string REG_NAME_HANDY_START_PAGE = "HANDY_START_PAGE";
 
-        internal static readonly string REG_NAME_HANDY_START_PASS = Conversions.ToString(ResourceStrings.bzes());
+        internal const string REG_NAME_HANDY_START_PASS = "HANDY_START_PASS";
 
         internal static readonly string S = Conversions.ToString(ResourceStrings.bzet());
 
         internal static readonly string s = Conversions.ToString(ResourceStrings.bzeu());
 
-        internal static readonly string SecondaryTableName = Conversions.ToString(ResourceStrings.bzev());
+        internal const string SecondaryTableName = "MST_DEVICE_SETTING_SUB";
 
-        internal static readonly string SERVER_NETWORK = Conversions.ToString(ResourceStrings.bzew());
+        internal const string SERVER_NETWORK = "\\\\";
 
-        internal static readonly string SettingTableName = Conversions.ToString(ResourceStrings.bzex());
+        internal const string SettingTableName = "MST_SYSTEM";
 
-        internal static readonly string SP_INSERT_MST_PD = Conversions.ToString(ResourceStrings.bzey());
+        internal const string SP_INSERT_MST_PD = "INSERT INTO ";
 
-        internal static readonly string SP_PREFIX = Conversions.ToString(ResourceStrings.bzez());
+        internal const string SP_PREFIX = "SELECT * FROM ";
 
-        internal static readonly string SP_SUFFIX = Conversions.ToString(ResourceStrings.bzfa());
+        internal const string SP_SUFFIX = ";";
 
-        internal static readonly string Tbl_ShisetuMaster = Conversions.ToString(ResourceStrings.bzfb());
+        internal const string Tbl_ShisetuMaster = "MST_SHISETU";
 
         internal static readonly string U = Conversions.ToString(ResourceStrings.bzfc());
 
@@ -355,19 +355,19 @@ namespace App.Settings
 
         internal static readonly string uh = Conversions.ToString(ResourceStrings.bzfj());
 
-        internal static readonly string VAL_DEFALT_COMMONKEY = Conversions.ToString(ResourceStrings.bzfk());
+        internal const string VAL_DEFALT_COMMONKEY = " DEFAULT VALUES;";
 
-        internal static readonly string VFMNT_LIMIT_VALUE = Conversions.ToString(ResourceStrings.bzfl());
+        internal const string VFMNT_LIMIT_VALUE = "LIMIT_VALUE";
 
-        internal static readonly string VFMNT_LIMIT_VALUE2 = Conversions.ToString(ResourceStrings.bzfm());
+        internal const string VFMNT_LIMIT_VALUE2 = "LIMIT_VALUE2";
 
-        internal static readonly string VFMNT_LIMITE_TYPE = Conversions.ToString(ResourceStrings.bzfn());
+        internal const string VFMNT_LIMITE_TYPE = "LIMIT_TYPE";
 
-        internal static readonly string VFMNT_OVER_FLG = Conversions.ToString(ResourceStrings.bzfo());
+        internal const string VFMNT_OVER_FLG = "OVER_FLG";
 
-        internal static readonly string VFMNT_UNDER_FLG = Conversions.ToString(ResourceStrings.bzfp());
+        internal const string VFMNT_UNDER_FLG = "UNDER_FLG";
 
-        internal static readonly string VFMNT_VF_ID = Conversions.ToString(ResourceStrings.bzfq());
+        internal const string VFMNT_VF_ID = "VF_ID = ";
 
         internal static readonly string w0 = Conversions.ToString(ResourceStrings.bzfr());
 
@@ -463,9 +463,9 @@ namespace App.Settings
 
         internal static readonly string Z = Conversions.ToString(ResourceStrings.bzhl());
 
-        internal static readonly string DB_RECEPT_NAME = Conversions.ToString(ResourceStrings.bzhm());
+        internal const string DB_RECEPT_NAME = "Recept";
 
-        internal static readonly string DelFlag = Conversions.ToString(ResourceStrings.bzhn());
+        internal const string DelFlag = " AND DelFlag = 0";
 
         internal static string G_CON_RECEPT
         {
@@ -477,19 +477,19 @@ namespace App.Settings
 
         internal static readonly string J = Conversions.ToString(ResourceStrings.bzho());
 
-        internal static readonly string PATH_SRV_PC_SETTING = Conversions.ToString(ResourceStrings.bzhp());
+        internal const string PATH_SRV_PC_SETTING = "SrvPcSetting.exe";
 
-        internal static readonly string PetSys_Mon = Conversions.ToString(ResourceStrings.bzhq());
+        internal const string PetSys_Mon = "C:\\PetSysMon";
 
-        internal static readonly string Row_Setuyaku_Luwon_Date = Conversions.ToString(ResourceStrings.bzhr());
+        internal const string Row_Setuyaku_Luwon_Date = "setuyaku_date";
 
-        internal static readonly string Tbl_Setuyaku_Luwon = Conversions.ToString(ResourceStrings.bzhs());
+        internal const string Tbl_Setuyaku_Luwon = "TBL_SETUYAKU_LUWON";
 
         internal static readonly string URL_SUPPORT = Conversions.ToString(ResourceStrings.bzht());
 
         internal static readonly string V = Conversions.ToString(ResourceStrings.bzhu());
 
-        internal static readonly string WHERE = Conversions.ToString(ResourceStrings.bzhv());
+        internal const string WHERE = " WHERE ";
 
         internal static readonly string db = Conversions.ToString(ResourceStrings.bzhw());
 
@@ -509,19 +509,38 @@ namespace App.Settings
             }
         }
 
-        internal static readonly string db_master = Conversions.ToString(ResourceStrings.bzhx());
+        // The data and master databases under the names the main window's upgrade steps switch to.
+        internal static string db_master
+        {
+            get
+            {
+                return DatabaseName2;
+            }
+        }
 
         internal static readonly string nx = Conversions.ToString(ResourceStrings.bzhy());
 
         internal static readonly string ny = Conversions.ToString(ResourceStrings.bzhz());
 
-        internal static readonly string strDBName = Conversions.ToString(ResourceStrings.bzia());
+        internal static string strDBName
+        {
+            get
+            {
+                return DatabaseName1;
+            }
+        }
 
-        internal static readonly string strMasterDBName = Conversions.ToString(ResourceStrings.bzib());
+        internal static string strMasterDBName
+        {
+            get
+            {
+                return DatabaseName2;
+            }
+        }
 
-        internal static readonly string ASSETS = Conversions.ToString(ResourceStrings.bzic());
+        internal const string ASSETS = "エラー";
 
-        internal static readonly string PORT_NONE = Conversions.ToString(ResourceStrings.bzid());
+        internal const string PORT_NONE = "NONE";
 
         internal static readonly string wb = Conversions.ToString(ResourceStrings.bzie());
     }

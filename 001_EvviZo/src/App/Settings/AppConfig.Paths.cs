@@ -6,13 +6,13 @@ namespace App.Settings
     internal partial class AppConfig
     {
         // The portable installer DialogUpdateFileInfo opens.
-        internal static readonly string PERTABLE_INSTALLER_RDS_PATH = Conversions.ToString(ResourceStrings.goao());
+        internal const string PERTABLE_INSTALLER_RDS_PATH = "RdsInstaller.exe";
 
         // The B6 form order page DialogB6Order opens.
         internal static readonly string URI_B6_ORDER = Conversions.ToString(ResourceStrings.goap());
 
         // The list of utilities DialogUtilitySelect offers (CSV).
-        internal static readonly string UtilityListPath = Conversions.ToString(ResourceStrings.goaq());
+        internal const string UtilityListPath = "UtilityList.csv";
 
         // Programs are started by name plus this extension.
         internal const string ExeExtension = ".exe";

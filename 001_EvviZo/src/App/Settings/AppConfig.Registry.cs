@@ -6,18 +6,18 @@ namespace App.Settings
     internal partial class AppConfig
     {
         // Registry value (under the program's key) of the screen scale DialogAppSize sets.
-        internal static readonly string REG_NAME_APPSIZE = Conversions.ToString(ResourceStrings.goan());
+        internal const string REG_NAME_APPSIZE = "APPSIZE";
 
         // Registry names of the reservation print settings and their defaults.
         internal static readonly string ox = Conversions.ToString(ResourceStrings.gzqf());
 
-        internal static readonly string ReadReg = Conversions.ToString(ResourceStrings.gzqg());
+        internal const string ReadReg = "PRINT_";
 
-        internal static readonly string COMMON_REGKEY = Conversions.ToString(ResourceStrings.gzqh());
+        internal const string COMMON_REGKEY = "PRINT_COMMON";
 
-        internal static readonly string landscape = Conversions.ToString(ResourceStrings.gzqi());
+        internal const string landscape = "0";
 
-        internal static readonly string strPrtColor = Conversions.ToString(ResourceStrings.gzqj());
+        internal const string strPrtColor = "1";
 
         // A value under the program's key that the e-karte screen reads (FormConsultHistory).
         internal static readonly string od = Conversions.ToString(ResourceStrings.gyaak());
@@ -28,6 +28,6 @@ namespace App.Settings
 
         internal static readonly string pa = Conversions.ToString(ResourceStrings.gxbbg());
 
-        internal static readonly string REG_NAME_PAPERSIZE = Conversions.ToString(ResourceStrings.gxbbh());
+        internal const string REG_NAME_PAPERSIZE = "PAPERSIZE";
     }
 }

@@ -6,54 +6,54 @@ namespace App.Settings
     internal partial class AppConfig
     {
         // Tables of the main window's database upgrade steps (ModUtility) and of its Home dialogs.
-        internal static readonly string AR_SHZEI = Conversions.ToString(ResourceStrings.goaa());
+        internal const string AR_SHZEI = "AR_SHZEI";
 
-        internal static readonly string TBL_DISPCTL = Conversions.ToString(ResourceStrings.goab());
+        internal const string TBL_DISPCTL = "TBL_DISPCTL";
 
-        internal static readonly string TBL_DOCMEMO = Conversions.ToString(ResourceStrings.goac());
+        internal const string TBL_DOCMEMO = "TBL_DOCMEMO";
 
-        internal static readonly string TBL_DOCRECEE = Conversions.ToString(ResourceStrings.goad());
+        internal const string TBL_DOCRECEE = "TBL_DOCRECEE";
 
-        internal static readonly string TBL_DOCSCHEDULE = Conversions.ToString(ResourceStrings.goae());
+        internal const string TBL_DOCSCHEDULE = "TBL_DOCSCHEDULE";
 
-        internal static readonly string TBL_DOCTOR = Conversions.ToString(ResourceStrings.goaf());
+        internal const string TBL_DOCTOR = "TBL_DOCTOR";
 
-        internal static readonly string TBL_SYSDT = Conversions.ToString(ResourceStrings.goag());
+        internal const string TBL_SYSDT = "TBL_SYSDT";
 
-        internal static readonly string TBL_SYSTEM = Conversions.ToString(ResourceStrings.goah());
+        internal const string TBL_SYSTEM = "TBL_SYSTEM";
 
-        internal static readonly string TBL_TENCOM = Conversions.ToString(ResourceStrings.goai());
+        internal const string TBL_TENCOM = "TBL_TENCOM";
 
-        internal static readonly string TBL_TODOKEI = Conversions.ToString(ResourceStrings.goaj());
+        internal const string TBL_TODOKEI = "TBL_TODOKEI";
 
-        internal static readonly string TBL_UKEMAIN = Conversions.ToString(ResourceStrings.goak());
+        internal const string TBL_UKEMAIN = "TBL_UKEMAIN";
 
-        internal static readonly string TBL_VERSION = Conversions.ToString(ResourceStrings.goal());
+        internal const string TBL_VERSION = "TBL_VERSION";
 
-        internal static readonly string TBL_WORK = Conversions.ToString(ResourceStrings.goam());
+        internal const string TBL_WORK = "TBL_WORK";
 
         // Table of the hospital card print settings.
         internal static readonly string wW = Conversions.ToString(ResourceStrings.gtac());
 
         // Plan name column of the insurance plan table.
-        internal static readonly string COL_PLAN_NAME = Conversions.ToString(ResourceStrings.gtae());
+        internal const string COL_PLAN_NAME = "Ins_Plan_Name";
 
         // The card corner table (rewritable-card settings of the master program) and its columns:
         // printer type, print layout, label kind, white card kind, chip number replacements.
-        internal static readonly string TBL_RW_CORNER = Conversions.ToString(ResourceStrings.gtan());
+        internal const string TBL_RW_CORNER = "TBL_RW_CORNER";
 
-        internal static readonly string COL_RW_PRT_TYPE = Conversions.ToString(ResourceStrings.gtao());
+        internal const string COL_RW_PRT_TYPE = "PRT_TYPE";
 
-        internal static readonly string COL_RW_PRINT_INFO = Conversions.ToString(ResourceStrings.gtap());
+        internal const string COL_RW_PRINT_INFO = "PRINT_INFO";
 
-        internal static readonly string COL_RW_LABEL_KIND = Conversions.ToString(ResourceStrings.gtaq());
+        internal const string COL_RW_LABEL_KIND = "LABEL_KIND";
 
-        internal static readonly string COL_RW_CARD_KIND = Conversions.ToString(ResourceStrings.gtar());
+        internal const string COL_RW_CARD_KIND = "CARD_KIND";
 
-        internal static readonly string COL_RW_NAME_EX = Conversions.ToString(ResourceStrings.gtas());
+        internal const string COL_RW_NAME_EX = "NAME_EX";
 
         // Saved search conditions.
-        internal static readonly string TBL_CONDITION = Conversions.ToString(ResourceStrings.gzqa());
+        internal const string TBL_CONDITION = "TBL_CONDITION";
 
         // The reservation list's query parts and the columns/styles its grid draws by.
         internal const string szCommon4SQLAdapter_s = "SELECT * FROM ";
@@ -73,87 +73,87 @@ namespace App.Settings
         internal const string SCP_COLUMN_NAME_110_ROW_101_05 = "ROW_SELECTED";
 
         // Tables of the e-karte screen (FormConsultHistory).
-        internal static readonly string TBL_ETC_EXAM = Conversions.ToString(ResourceStrings.gyaaa());
+        internal const string TBL_ETC_EXAM = "TBL_ETC_EXAM";
 
-        internal static readonly string TBL_HTML_SETTING = Conversions.ToString(ResourceStrings.gyaab());
+        internal const string TBL_HTML_SETTING = "TBL_HTML_SETTING";
 
-        internal static readonly string TBL_SCHEMA = Conversions.ToString(ResourceStrings.gyaac());
+        internal const string TBL_SCHEMA = "TBL_SCHEMA";
 
-        internal static readonly string TBL_SOAP = Conversions.ToString(ResourceStrings.gyaad());
+        internal const string TBL_SOAP = "TBL_SOAP";
 
-        internal static readonly string TBL_SUB_A = Conversions.ToString(ResourceStrings.gyaae());
+        internal const string TBL_SUB_A = "TBL_SUB_A";
 
-        internal static readonly string TBL_SUB_B = Conversions.ToString(ResourceStrings.gyaaf());
+        internal const string TBL_SUB_B = "TBL_SUB_B";
 
-        internal static readonly string TBL_SUB_C = Conversions.ToString(ResourceStrings.gyaag());
+        internal const string TBL_SUB_C = "TBL_SUB_C";
 
-        internal static readonly string TBL_TREAT = Conversions.ToString(ResourceStrings.gyaah());
+        internal const string TBL_TREAT = "TBL_TREAT";
 
         // Tables of the e-karte's dialogs (vaccine, exam, SOAP, schema, memo and print dialogs), and the columns
         // of the memo and medicine tables.
-        internal static readonly string TBL_MEDICAL_TERM = Conversions.ToString(ResourceStrings.gxbaa());
+        internal const string TBL_MEDICAL_TERM = "TBL_MEDICAL_TERM";
 
-        internal static readonly string TBL_MEMO_CATEGORY = Conversions.ToString(ResourceStrings.gxbab());
+        internal const string TBL_MEMO_CATEGORY = "TBL_MEMO_CATEGORY";
 
-        internal static readonly string TBL_MEDICAL_INFO = Conversions.ToString(ResourceStrings.gxbac());
+        internal const string TBL_MEDICAL_INFO = "TBL_MEDICAL_INFO";
 
-        internal static readonly string TBL_KUTA = Conversions.ToString(ResourceStrings.gxbad());
+        internal const string TBL_KUTA = "TBL_KUTA";
 
-        internal static readonly string TBL_SPECIAL = Conversions.ToString(ResourceStrings.gxbae());
+        internal const string TBL_SPECIAL = "TBL_SPECIAL";
 
-        internal static readonly string TBL_RPRE = Conversions.ToString(ResourceStrings.gxbaf());
+        internal const string TBL_RPRE = "TBL_RPRE";
 
-        internal static readonly string TBL_PET_INFO = Conversions.ToString(ResourceStrings.gxbag());
+        internal const string TBL_PET_INFO = "TBL_PET_INFO";
 
-        internal static readonly string TBL_PET = Conversions.ToString(ResourceStrings.gxbah());
+        internal const string TBL_PET = "TBL_PET";
 
-        internal static readonly string TBL_MEMO_ITEM = Conversions.ToString(ResourceStrings.gxbai());
+        internal const string TBL_MEMO_ITEM = "TBL_MEMO_ITEM";
 
-        internal static readonly string TBL_MEDICINE = Conversions.ToString(ResourceStrings.gxbaj());
+        internal const string TBL_MEDICINE = "TBL_MEDICINE";
 
-        internal static readonly string TBL_KARTE = Conversions.ToString(ResourceStrings.gxbak());
+        internal const string TBL_KARTE = "TBL_KARTE";
 
-        internal static readonly string TBL_CONSULT_MEDOCINE = Conversions.ToString(ResourceStrings.gxbal());
+        internal const string TBL_CONSULT_MEDOCINE = "TBL_CONSULT_MEDICINE";
 
-        internal static readonly string COMMENT_TEMPLATE_TBL = Conversions.ToString(ResourceStrings.gxbam());
+        internal const string COMMENT_TEMPLATE_TBL = "TBL_COMMENT_TEMPLATE";
 
         internal static readonly string wH = Conversions.ToString(ResourceStrings.gxban());
 
         internal static readonly string wz = Conversions.ToString(ResourceStrings.gxbao());
 
-        internal static readonly string MEMO_GRP_ID = Conversions.ToString(ResourceStrings.gxbap());
+        internal const string MEMO_GRP_ID = "GRP_ID";
 
-        internal static readonly string MEDICINE_EFFICACY = Conversions.ToString(ResourceStrings.gxbaq());
+        internal const string MEDICINE_EFFICACY = "EFFICACY";
 
-        internal static readonly string MEMO_ITEM_SORT = Conversions.ToString(ResourceStrings.gxbar());
+        internal const string MEMO_ITEM_SORT = "ITEM_SORT";
 
-        internal static readonly string MEMO_ITEM_NO = Conversions.ToString(ResourceStrings.gxbas());
+        internal const string MEMO_ITEM_NO = "ITEM_NO";
 
-        internal static readonly string MEMO_ITEM_CATEGORY_ID = Conversions.ToString(ResourceStrings.gxbat());
+        internal const string MEMO_ITEM_CATEGORY_ID = "ITEM_CATEGORY_ID";
 
-        internal static readonly string MEMO_CATEGORY_ID = Conversions.ToString(ResourceStrings.gxbau());
+        internal const string MEMO_CATEGORY_ID = "CATEGORY_ID";
 
-        internal static readonly string MEMO_ITEM_TEXT = Conversions.ToString(ResourceStrings.gxbav());
+        internal const string MEMO_ITEM_TEXT = "ITEM_TEXT";
 
-        internal static readonly string MEMO_ITEM_MARK = Conversions.ToString(ResourceStrings.gxbaw());
+        internal const string MEMO_ITEM_MARK = "★";
 
-        internal static readonly string MEMO_ITEM_ID = Conversions.ToString(ResourceStrings.gxbax());
+        internal const string MEMO_ITEM_ID = "ITEM_ID";
 
-        internal static readonly string MEMO_ITEM_FLAG = Conversions.ToString(ResourceStrings.gxbay());
+        internal const string MEMO_ITEM_FLAG = "ITEM_FLAG";
 
-        internal static readonly string MEMO_ITEM_ALL_CONDITION = Conversions.ToString(ResourceStrings.gxbaz());
+        internal const string MEMO_ITEM_ALL_CONDITION = " AND ITEM_SORT > 0";
 
-        internal static readonly string MEMO_CATEGORY_SORT = Conversions.ToString(ResourceStrings.gxbba());
+        internal const string MEMO_CATEGORY_SORT = "CATEGORY_SORT";
 
-        internal static readonly string MEMO_CATEGORY_NAME = Conversions.ToString(ResourceStrings.gxbbb());
+        internal const string MEMO_CATEGORY_NAME = "CATEGORY_NAME";
 
-        internal static readonly string MEDICINE_MEDICAL_TYPE = Conversions.ToString(ResourceStrings.gxbbc());
+        internal const string MEDICINE_MEDICAL_TYPE = "MEDICAL_TYPE";
 
-        internal static readonly string MEDICINE_CODE = Conversions.ToString(ResourceStrings.gxbbd());
+        internal const string MEDICINE_CODE = "MEDICINE_CODE";
 
-        internal static readonly string CONSULT_MEDICINE_CODE = Conversions.ToString(ResourceStrings.gxbbe());
+        internal const string CONSULT_MEDICINE_CODE = "MEDICINE_CODE";
 
-        internal static readonly string TBL_IMAGE_FILES = Conversions.ToString(ResourceStrings.gxbzz());
+        internal const string TBL_IMAGE_FILES = "TBL_IMAGE_FILES";
 
         internal const string SQL_DB_DATETIMEFORMAT = "yyyy/MM/dd HH:mm:ss";
 
@@ -163,24 +163,24 @@ namespace App.Settings
         // The diagnosis list's query pieces: head ahead of the table name, tails after it.
         internal static object getClient()
         {
-            return ResourceStrings.gxbbr();
+            return "SELECT * FROM ";
         }
 
         internal static object getReference()
         {
-            return ResourceStrings.gxbbs();
+            return " ORDER BY sort_no";
         }
 
         internal static object getReference1()
         {
-            return ResourceStrings.gxbbt();
+            return " ORDER BY category_no, sort_no";
         }
 
         // The schema and tables of the estimates (DialogEstimate).
-        internal static readonly string DbSchema = Conversions.ToString(ResourceStrings.gxbcl());
+        internal const string DbSchema = "dbo";
 
-        internal static readonly string EstimateTable = Conversions.ToString(ResourceStrings.gxbcm());
+        internal const string EstimateTable = "MST_RYOKIN_PUBLIC";
 
-        internal static readonly string SettingTable = Conversions.ToString(ResourceStrings.gxbcn());
+        internal const string SettingTable = "MST_SYSTEM";
     }
 }

@@ -9,22 +9,22 @@ namespace App.Settings
         internal static readonly string ui = Conversions.ToString(ResourceStrings.gtad());
 
         // The e-karte's dialogs: message texts, their captions, and the "all" item of their combo boxes.
-        internal static readonly string MESSAGE_CAPTION_1 = Conversions.ToString(ResourceStrings.gxbbi());
+        internal const string MESSAGE_CAPTION_1 = "お知らせ";
 
-        internal static readonly string MESSAGE_CAPTION_3 = Conversions.ToString(ResourceStrings.gxbbj());
+        internal const string MESSAGE_CAPTION_3 = "確認";
 
-        internal static readonly string MESSAGE_CAPTION_4 = Conversions.ToString(ResourceStrings.gxbbk());
+        internal const string MESSAGE_CAPTION_4 = "エラー";
 
-        internal static readonly string MESSAGE_EKARTE_18 = Conversions.ToString(ResourceStrings.gxbbl());
+        internal const string MESSAGE_EKARTE_18 = "メモを登録します。よろしいですか？";
 
-        internal static readonly string MESSAGE_EKARTE_19 = Conversions.ToString(ResourceStrings.gxbbm());
+        internal const string MESSAGE_EKARTE_19 = "このメモは他の端末で更新されています。最新の内容を表示します。";
 
-        internal static readonly string MESSAGE_EKARTE_20 = Conversions.ToString(ResourceStrings.gxbbn());
+        internal const string MESSAGE_EKARTE_20 = "メモの登録に失敗しました。\r\n";
 
-        internal static readonly string MESSAGE_EKARTE_24 = Conversions.ToString(ResourceStrings.gxbbo());
+        internal const string MESSAGE_EKARTE_24 = "投与回数の取得に失敗しました。\r\n";
 
-        internal static readonly string MESSAGE_CONSULT_USER_MODIFIED_1 = Conversions.ToString(ResourceStrings.gxbbp());
+        internal const string MESSAGE_CONSULT_USER_MODIFIED_1 = "MEMO";
 
-        internal static readonly string CBBX_ITEM_ALL = Conversions.ToString(ResourceStrings.gxbbq());
+        internal const string CBBX_ITEM_ALL = "すべて";
     }
 }

@@ -14,14 +14,14 @@ namespace App.Settings
 
         // The e-karte screen: the width of the checkup result page at normal size and at 125 %, and the value a
         // vaccine row's kind column is compared with to choose how the vaccine dialog opens (pf).
-        internal static readonly string HtmlWidthNormal = Conversions.ToString(ResourceStrings.gyaai());
+        internal const string HtmlWidthNormal = "800";
 
-        internal static readonly string HtmlWidthZoom125 = Conversions.ToString(ResourceStrings.gyaaj());
+        internal const string HtmlWidthZoom125 = "1000";
 
         internal static readonly string pf = Conversions.ToString(ResourceStrings.gyaal());
 
         // The word category of the inquiry templates in the custom dictionary.
-        internal static readonly string EformTemplateWordCat = Conversions.ToString(ResourceStrings.gxbzy());
+        internal const string EformTemplateWordCat = "1";
 
         // Service code sent in the iPet online request.
         internal static readonly string ua = Conversions.ToString(ResourceStrings.gxbcj());
