@@ -96,20 +96,21 @@ namespace EvviZo.Tests.Jobs
 		}
 
 		[Fact]
-		public void MemoEntryStopsAtTheSettingsWhenSaved()
+		public void MemoEntryAsksBeforeSaving()
 		{
 			DialogEkarteMedicalMemo memo = new DialogEkarteMedicalMemo(3, 7, "2026/08/01");
 			Exception saveStop = null;
+			List<Form> seen;
 			List<Exception> loadStops = ShowDialogWorked(memo, () =>
 			{
 				((TextBox)Reflect.Get(memo, "tbx_memo")).Text = "経過観察";
 				saveStop = Record.Exception(() => ((Button)Reflect.Get(memo, "btn_ok")).PerformClick());
-			}, out _);
+			}, out seen);
 
-			// The template is read from the settings class (w.ac) as it loads, and the confirmation's
-			// text on OK is there too.
-			Assert.IsType<TypeInitializationException>(Assert.Single(loadStops));
-			Assert.IsType<TypeInitializationException>(saveStop);
+			// The template's query stops as it loads; OK asks its confirmation, and unanswered it saves nothing.
+			Assert.Single(loadStops);
+			Assert.Null(saveStop);
+			Assert.Contains(seen, f => f.GetType().Name == "MessageBoxForm" && f.Text == "確認");
 			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
 		}
 
