@@ -73,7 +73,7 @@ namespace w
                 {
                     bbey();
                 }
-                DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
+                DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + (plan_code ?? "").Replace("'", "''") + "'");
                 return (rows.Length > 0) ? rows[0] : null;
             }
 
