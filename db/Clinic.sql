@@ -460,3 +460,37 @@ CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
     general_name nvarchar(100) COLLATE NOCASE,
     kensa_item_name nvarchar(400) COLLATE NOCASE
 );
+
+-- 予防のマスタ: 動物種類の名前と使用 (DialogPvntVaccine, DialogPvntFilaria の種類の一覧)、フィラリア
+-- (DialogPvntFilaria)、フィラリアの推奨月 (DialogPvntFilaMonth: 1行)、狂犬病の保健所 (DialogPvntKyoken)
+ALTER TABLE MST_PET_KIND ADD KIND_NAME nvarchar(50) COLLATE NOCASE;
+ALTER TABLE MST_PET_KIND ADD USE_FLG bit NOT NULL DEFAULT 1;
+
+CREATE TABLE MST_PVNT_FILARIA (
+    fila_id INTEGER PRIMARY KEY,
+    fila_name nvarchar(100) COLLATE NOCASE,
+    pet_kind nvarchar(50) COLLATE NOCASE,
+    no_visit_flg bit NOT NULL DEFAULT 0,
+    inject_flg bit NOT NULL DEFAULT 0,
+    nextday_type int NOT NULL DEFAULT 0,
+    intervals int NOT NULL DEFAULT -1,
+    disp_order int,
+    visit_months decimal(9,1),
+    ryokin_no bigint
+);
+
+CREATE TABLE MST_PVNT_PRT_FILA_MONTH (
+    month_01 bit NOT NULL DEFAULT 0, month_02 bit NOT NULL DEFAULT 0, month_03 bit NOT NULL DEFAULT 0,
+    month_04 bit NOT NULL DEFAULT 0, month_05 bit NOT NULL DEFAULT 0, month_06 bit NOT NULL DEFAULT 0,
+    month_07 bit NOT NULL DEFAULT 0, month_08 bit NOT NULL DEFAULT 0, month_09 bit NOT NULL DEFAULT 0,
+    month_10 bit NOT NULL DEFAULT 0, month_11 bit NOT NULL DEFAULT 0, month_12 bit NOT NULL DEFAULT 0
+);
+INSERT INTO MST_PVNT_PRT_FILA_MONTH (month_01) VALUES (0);
+
+CREATE TABLE MST_PVNT_HEALTH_CENTER (
+    hc_id INTEGER PRIMARY KEY,
+    hc_name nvarchar(100) COLLATE NOCASE,
+    update_date datetime,
+    hc_seq int,
+    hc_ryaku nvarchar(20) COLLATE NOCASE
+);

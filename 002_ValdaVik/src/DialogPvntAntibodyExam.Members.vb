@@ -1,4 +1,4 @@
-' DialogPvntAntibodyExam: the members its pieces call: column names and messages (the hidden table W.ap), grid
+' DialogPvntAntibodyExam: the members its pieces call: column names, messages and SQL pieces, grid
 ' styles and kinds, the lists' working tables, the fee lookup, value helpers and disposal.
 Imports System.Data.SqlClient
 
@@ -6,43 +6,43 @@ Partial Public Class DialogPvntAntibodyExam
 
 #Region "定数"
 
-    '列名 (W.ap)
-    Private Shared ReadOnly ColName_Abt_Name As String = W.ap.AbtExam_ColName_Abt_Name()
-    Private Shared ReadOnly ColName_DefaultValue As String = W.ap.AbtExam_ColName_DefaultValue()
-    Private Shared ReadOnly ColName_ExamCode As String = W.ap.AbtExam_ColName_ExamCode()
-    Private Shared ReadOnly ColName_ExamId As String = W.ap.AbtExam_ColName_ExamId()
-    Private Shared ReadOnly ColName_ExmId As String = W.ap.AbtExam_ColName_ExmId()
-    Private Shared ReadOnly ColName_HanteiFlag1 As String = W.ap.AbtExam_ColName_HanteiFlag1()
-    Private Shared ReadOnly ColName_HanteiFlag2 As String = W.ap.AbtExam_ColName_HanteiFlag2()
-    Private Shared ReadOnly ColName_ItemKndcd As String = W.ap.AbtExam_ColName_ItemKndcd()
-    Private Shared ReadOnly ColName_Item_Name As String = W.ap.AbtExam_ColName_Item_Name()
-    Private Shared ReadOnly ColName_KensaTypeCd As String = W.ap.AbtExam_ColName_KensaTypeCd()
-    Private Shared ReadOnly ColName_LineNo As String = W.ap.AbtExam_ColName_LineNo()
-    Private Shared ReadOnly ColName_Master_Name As String = W.ap.AbtExam_ColName_Master_Name()
-    Private Shared ReadOnly ColName_Mastervactype As String = W.ap.AbtExam_ColName_Mastervactype()
-    Private Shared ReadOnly ColName_MeterAge As String = W.ap.AbtExam_ColName_MeterAge()
-    Private Shared ReadOnly ColName_Meter_Age As String = W.ap.AbtExam_ColName_Meter_Age()
-    Private Shared ReadOnly ColName_Num As String = W.ap.AbtExam_ColName_Num()
-    Private Shared ReadOnly ColName_Pet_Kind_CD As String = W.ap.AbtExam_ColName_Pet_Kind_CD()
-    Private Shared ReadOnly ColName_Result As String = W.ap.AbtExam_ColName_Result()
-    Private Shared ReadOnly ColName_RyokinNo As String = W.ap.AbtExam_ColName_RyokinNo()
-    Private Shared ReadOnly ColName_SortNo As String = W.ap.AbtExam_ColName_SortNo()
-    Private Shared ReadOnly ColName_StatusChk As String = W.ap.AbtExam_ColName_StatusChk()
-    Private Shared ReadOnly ColName_VacchkId As String = W.ap.AbtExam_ColName_VacchkId()
-    Private Shared ReadOnly ColName_Vacchk_Result As String = W.ap.AbtExam_ColName_Vacchk_Result()
-    Private Shared ReadOnly ColName_Value1 As String = W.ap.AbtExam_ColName_Value1()
-    Private Shared ReadOnly ColName_Value2 As String = W.ap.AbtExam_ColName_Value2()
+    '列名
+    Private Shared ReadOnly ColName_Abt_Name As String = "ABT_NAME"
+    Private Shared ReadOnly ColName_DefaultValue As String = "DEFAULT_VALUE"
+    Private Shared ReadOnly ColName_ExamCode As String = "EXAM_CODE"
+    Private Shared ReadOnly ColName_ExamId As String = "EXAM_ID"
+    Private Shared ReadOnly ColName_ExmId As String = "EXM_ID"
+    Private Shared ReadOnly ColName_HanteiFlag1 As String = "HANTEI_FLAG1"
+    Private Shared ReadOnly ColName_HanteiFlag2 As String = "HANTEI_FLAG2"
+    Private Shared ReadOnly ColName_ItemKndcd As String = "ITEM_KNDCD"
+    Private Shared ReadOnly ColName_Item_Name As String = "ITEM_NAME"
+    Private Shared ReadOnly ColName_KensaTypeCd As String = "KENSA_TYPE_CD"
+    Private Shared ReadOnly ColName_LineNo As String = "LINE_NO"
+    Private Shared ReadOnly ColName_Master_Name As String = "MASTER_NAME"
+    Private Shared ReadOnly ColName_Mastervactype As String = "MASTER_VACTYPE"
+    Private Shared ReadOnly ColName_MeterAge As String = "METER_AGE"
+    Private Shared ReadOnly ColName_Meter_Age As String = "METER_AGE"
+    Private Shared ReadOnly ColName_Num As String = "NUM"
+    Private Shared ReadOnly ColName_Pet_Kind_CD As String = "PET_KIND_CD"
+    Private Shared ReadOnly ColName_Result As String = "RESULT"
+    Private Shared ReadOnly ColName_RyokinNo As String = "RYOKIN_NO"
+    Private Shared ReadOnly ColName_SortNo As String = "SORT_NO"
+    Private Shared ReadOnly ColName_StatusChk As String = "STATUS_CHK"
+    Private Shared ReadOnly ColName_VacchkId As String = "VACCHK_ID"
+    Private Shared ReadOnly ColName_Vacchk_Result As String = "VACCHK_RESULT"
+    Private Shared ReadOnly ColName_Value1 As String = "VALUE1"
+    Private Shared ReadOnly ColName_Value2 As String = "VALUE2"
 
-    'メッセージ (W.ap)
-    Private Shared ReadOnly APP_UPDATE As String = W.ap.AbtExam_APP_UPDATE()
-    Private Shared ReadOnly APP_TITLE As String = W.ap.AbtExam_APP_TITLE()
-    Private Shared ReadOnly APP_UPDATE_ERR As String = W.ap.AbtExam_APP_UPDATE_ERR()
-    Private Shared ReadOnly APP_CAPTION As String = W.ap.AbtExam_APP_CAPTION()
-    Private Shared ReadOnly CANCEL_CONFIRM As String = W.ap.AbtExam_CANCEL_CONFIRM()
-    Private Shared ReadOnly ERR_MSG As String = W.ap.AbtExam_ERR_MSG()
-    Private Shared ReadOnly ABT_CAP As String = W.ap.AbtExam_ABT_CAP()
-    Private Shared ReadOnly ABT_CAP_END As String = W.ap.AbtExam_ABT_CAP_END()
-    Private Shared ReadOnly ABT_VACCHK_CAP As String = W.ap.AbtExam_ABT_VACCHK_CAP()
+    'メッセージ
+    Private Shared ReadOnly APP_UPDATE As String = "抗体検査の設定を登録します。よろしいですか？"
+    Private Shared ReadOnly APP_TITLE As String = "登録の確認"
+    Private Shared ReadOnly APP_UPDATE_ERR As String = "登録に失敗しました。"
+    Private Shared ReadOnly APP_CAPTION As String = "エラー"
+    Private Shared ReadOnly CANCEL_CONFIRM As String = "変更した内容は保存されません。よろしいですか？"
+    Private Shared ReadOnly ERR_MSG As String = "確認"
+    Private Shared ReadOnly ABT_CAP As String = "抗体検査項目（"
+    Private Shared ReadOnly ABT_CAP_END As String = "）"
+    Private Shared ReadOnly ABT_VACCHK_CAP As String = "抗体価チェック項目（"
 
     'グリッドのスタイル名
     Private Const GRID_STYLE_ORANGE As String = "Orange"
@@ -50,49 +50,49 @@ Partial Public Class DialogPvntAntibodyExam
     Private Const GRID_STYLE_BLUE As String = "Blue"
 
     Private NotInheritable Class KensaTypeCode
-        Friend Shared ReadOnly PNTypeCdNo As String = W.ap.KensaTypeCode_PNTypeCdNo()
-        Friend Shared ReadOnly NumericTypeCdNo As String = W.ap.KensaTypeCode_NumericTypeCdNo()
-        Friend Shared ReadOnly PN2TypeCdNo As String = W.ap.KensaTypeCode_PN2TypeCdNo()
+        Friend Shared ReadOnly PNTypeCdNo As String = "1"
+        Friend Shared ReadOnly NumericTypeCdNo As String = "2"
+        Friend Shared ReadOnly PN2TypeCdNo As String = "3"
     End Class
     Private NotInheritable Class ExaminfoMark
-        Friend Shared ReadOnly Unit As String = W.ap.ExaminfoMark_Unit()
-        Friend Shared ReadOnly Positive As String = W.ap.ExaminfoMark_Positive()
-        Friend Shared ReadOnly Positive2 As String = W.ap.ExaminfoMark_Positive2()
-        Friend Shared ReadOnly Negative As String = W.ap.ExaminfoMark_Negative()
+        Friend Shared ReadOnly Unit As String = "倍"
+        Friend Shared ReadOnly Positive As String = "(+)"
+        Friend Shared ReadOnly Positive2 As String = "(+)"
+        Friend Shared ReadOnly Negative As String = "(-)"
     End Class
     Private NotInheritable Class ExaminfoIstr
-        Friend Shared ReadOnly Istr As String = W.ap.ExaminfoIstr_Istr()
+        Friend Shared ReadOnly Istr As String = "～"
     End Class
     Private NotInheritable Class ExaminfoData
-        Friend Shared ReadOnly DataExecute As String = W.ap.ExaminfoData_DataExecute()
-        Friend Shared ReadOnly DataCancel As String = W.ap.ExaminfoData_DataCancel()
-        Friend Shared ReadOnly DataNothing As String = W.ap.ExaminfoData_DataNothing()
-        Friend Shared ReadOnly DataSeparator As String = W.ap.ExaminfoData_DataSeparator()
-        Friend Shared ReadOnly DataZero As String = W.ap.ExaminfoData_DataZero()
+        Friend Shared ReadOnly DataExecute As String = "1"
+        Friend Shared ReadOnly DataCancel As String = "0"
+        Friend Shared ReadOnly DataNothing As String = ", '"
+        Friend Shared ReadOnly DataSeparator As String = "', "
+        Friend Shared ReadOnly DataZero As String = ");"
     End Class
     Private NotInheritable Class PvntAbtData
-        Friend Shared ReadOnly KensaTypeCd As String = W.ap.PvntAbtData_KensaTypeCd()
-        Friend Shared ReadOnly Value1 As String = W.ap.PvntAbtData_Value1()
-        Friend Shared ReadOnly HanteiFlag1 As String = W.ap.PvntAbtData_HanteiFlag1()
-        Friend Shared ReadOnly Value2 As String = W.ap.PvntAbtData_Value2()
-        Friend Shared ReadOnly HanteiFlag2 As String = W.ap.PvntAbtData_HanteiFlag2()
-        Friend Shared ReadOnly LineNo As String = W.ap.PvntAbtData_LineNo()
-        Friend Shared ReadOnly MeterAge As String = W.ap.PvntAbtData_MeterAge()
-        Friend Shared ReadOnly ExamCode As String = W.ap.PvntAbtData_ExamCode()
+        Friend Shared ReadOnly KensaTypeCd As String = " (KENSA_TYPE_CD, VALUE1, HANTEI_FLAG1, VALUE2, HANTEI_FLAG2, LINE_NO, METER_AGE, EXM_ID) VALUES ('"
+        Friend Shared ReadOnly Value1 As String = "', "
+        Friend Shared ReadOnly HanteiFlag1 As String = ", "
+        Friend Shared ReadOnly Value2 As String = ", "
+        Friend Shared ReadOnly HanteiFlag2 As String = ", "
+        Friend Shared ReadOnly LineNo As String = ", "
+        Friend Shared ReadOnly MeterAge As String = ", '"
+        Friend Shared ReadOnly ExamCode As String = "', "
     End Class
     Private NotInheritable Class PvntVactype
-        Friend Shared ReadOnly Ins As String = W.ap.PvntVactype_Ins()
-        Friend Shared ReadOnly MasterName As String = W.ap.PvntVactype_MasterName()
-        Friend Shared ReadOnly Num As String = W.ap.PvntVactype_Num()
-        Friend Shared ReadOnly MeterAge As String = W.ap.PvntVactype_MeterAge()
-        Friend Shared ReadOnly VacchkId As String = W.ap.PvntVactype_VacchkId()
+        Friend Shared ReadOnly Ins As String = " (MASTER_NAME, NUM, METER_AGE, VACCHK_ID) VALUES ("
+        Friend Shared ReadOnly MasterName As String = "'"
+        Friend Shared ReadOnly Num As String = "', "
+        Friend Shared ReadOnly MeterAge As String = ", '"
+        Friend Shared ReadOnly VacchkId As String = "', "
     End Class
     Private NotInheritable Class PrtCls
-        Friend Shared ReadOnly CommasSeparated As String = W.ap.PrtCls_CommasSeparated()
+        Friend Shared ReadOnly CommasSeparated As String = " (DEFAULT_VALUE, ITEM_NAME, EXAM_ID) VALUES ("
     End Class
     Private NotInheritable Class Material
         Friend NotInheritable Class Bom
-            Friend Shared ReadOnly Ins As String = W.ap.Material_Bom_Ins()
+            Friend Shared ReadOnly Ins As String = "INSERT INTO "
         End Class
     End Class
 
@@ -254,11 +254,11 @@ Partial Public Class DialogPvntAntibodyExam
 #Region "エラー表示"
 
     Private Sub DispError()
-        MessageBox.Show(W.ap.AbtExam_DispError(), W.ap.AbtExam_ERR_MSG(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        MessageBox.Show("抗体検査の表示に失敗しました。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 
     Private Sub DispRegistError()
-        MessageBox.Show(W.ap.AbtExam_DispRegistError(), W.ap.AbtExam_ERR_MSG(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        MessageBox.Show("料金コードを登録できませんでした。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 
 #End Region

@@ -1,40 +1,40 @@
-' DialogPvntFilaMonth: the SQL, column names and texts it uses (the hidden table W.ap), the connection, and the month
+' DialogPvntFilaMonth: the SQL, column names and texts it uses, the connection, and the month
 ' check boxes' handler that shows the next month.
 Partial Public Class DialogPvntFilaMonth
 
-    'SQL・列名・文言 (W.ap)
-    Private Shared ReadOnly qrystr As String = W.ap.FilaMonth_qrystr()
-    Private Shared ReadOnly CHECK_UPDT_TXT As String = W.ap.FilaMonth_CHECK_UPDT_TXT()
-    Private Shared ReadOnly NOTIFICATION As String = W.ap.FilaMonth_NOTIFICATION()
-    Private Shared ReadOnly updtqrystr As String = W.ap.FilaMonth_updtqrystr()
-    Private Shared ReadOnly jan As String = W.ap.FilaMonth_jan()
-    Private Shared ReadOnly feb As String = W.ap.FilaMonth_feb()
-    Private Shared ReadOnly mac As String = W.ap.FilaMonth_mac()
-    Private Shared ReadOnly apr As String = W.ap.FilaMonth_apr()
-    Private Shared ReadOnly may As String = W.ap.FilaMonth_may()
-    Private Shared ReadOnly jun As String = W.ap.FilaMonth_jun()
-    Private Shared ReadOnly jul As String = W.ap.FilaMonth_jul()
-    Private Shared ReadOnly aug As String = W.ap.FilaMonth_aug()
-    Private Shared ReadOnly sep As String = W.ap.FilaMonth_sep()
-    Private Shared ReadOnly oct As String = W.ap.FilaMonth_oct()
-    Private Shared ReadOnly nov As String = W.ap.FilaMonth_nov()
-    Private Shared ReadOnly dece As String = W.ap.FilaMonth_dece()
-    Private Shared ReadOnly SQL_equ_apst As String = W.ap.FilaMonth_SQL_equ_apst()
-    Private Shared ReadOnly Flag_On As String = W.ap.FilaMonth_Flag_On()
-    Private Shared ReadOnly Flag_off As String = W.ap.FilaMonth_Flag_off()
-    Private Shared ReadOnly SQL_UPDATE As String = W.ap.FilaMonth_SQL_UPDATE()
-    Private Shared ReadOnly usrsql_01 As String = W.ap.FilaMonth_usrsql_01()
-    Private Shared ReadOnly usrsql_02 As String = W.ap.FilaMonth_usrsql_02()
-    Private Shared ReadOnly usrsql_03 As String = W.ap.FilaMonth_usrsql_03()
-    Private Shared ReadOnly usrsql_04 As String = W.ap.FilaMonth_usrsql_04()
-    Private Shared ReadOnly usrsql_05 As String = W.ap.FilaMonth_usrsql_05()
-    Private Shared ReadOnly usrsql_06 As String = W.ap.FilaMonth_usrsql_06()
-    Private Shared ReadOnly usrsql_07 As String = W.ap.FilaMonth_usrsql_07()
-    Private Shared ReadOnly usrsql_08 As String = W.ap.FilaMonth_usrsql_08()
-    Private Shared ReadOnly usrsql_09 As String = W.ap.FilaMonth_usrsql_09()
-    Private Shared ReadOnly usrsql_10 As String = W.ap.FilaMonth_usrsql_10()
-    Private Shared ReadOnly usrsql_11 As String = W.ap.FilaMonth_usrsql_11()
-    Private Shared ReadOnly usrsql_12 As String = W.ap.FilaMonth_usrsql_12()
+    'SQL・列名・文言
+    Private Shared ReadOnly qrystr As String = "SELECT * FROM "
+    Private Shared ReadOnly CHECK_UPDT_TXT As String = "フィラリアの推奨月を登録します。よろしいですか？"
+    Private Shared ReadOnly NOTIFICATION As String = "確認"
+    Private Shared ReadOnly updtqrystr As String = "UPDATE "
+    Private Shared ReadOnly jan As String = " SET month_01"
+    Private Shared ReadOnly feb As String = ", month_02"
+    Private Shared ReadOnly mac As String = ", month_03"
+    Private Shared ReadOnly apr As String = ", month_04"
+    Private Shared ReadOnly may As String = ", month_05"
+    Private Shared ReadOnly jun As String = ", month_06"
+    Private Shared ReadOnly jul As String = ", month_07"
+    Private Shared ReadOnly aug As String = ", month_08"
+    Private Shared ReadOnly sep As String = ", month_09"
+    Private Shared ReadOnly oct As String = ", month_10"
+    Private Shared ReadOnly nov As String = ", month_11"
+    Private Shared ReadOnly dece As String = ", month_12"
+    Private Shared ReadOnly SQL_equ_apst As String = " = '"
+    Private Shared ReadOnly Flag_On As String = "1'"
+    Private Shared ReadOnly Flag_off As String = "0'"
+    Private Shared ReadOnly SQL_UPDATE As String = " WHERE 1 = 1;"
+    Private Shared ReadOnly usrsql_01 As String = "month_01"
+    Private Shared ReadOnly usrsql_02 As String = "month_02"
+    Private Shared ReadOnly usrsql_03 As String = "month_03"
+    Private Shared ReadOnly usrsql_04 As String = "month_04"
+    Private Shared ReadOnly usrsql_05 As String = "month_05"
+    Private Shared ReadOnly usrsql_06 As String = "month_06"
+    Private Shared ReadOnly usrsql_07 As String = "month_07"
+    Private Shared ReadOnly usrsql_08 As String = "month_08"
+    Private Shared ReadOnly usrsql_09 As String = "month_09"
+    Private Shared ReadOnly usrsql_10 As String = "month_10"
+    Private Shared ReadOnly usrsql_11 As String = "month_11"
+    Private Shared ReadOnly usrsql_12 As String = "month_12"
 
     ''' <summary>
     ''' 接続文字列

@@ -56,7 +56,7 @@ Partial Public Class DialogPvntFilaMonth
                 Dim vcmd As SqlCommand = vcn.CreateCommand
                 ' Each line below appends one month's column and its flag, with box n standing for
                 ' month n, January first.
-                Dim vqrystr As String = updtqrystr & MST_PVNT_PRT_FILA_MONTH & " WHERE 1"
+                Dim vqrystr As String = updtqrystr & MST_PVNT_PRT_FILA_MONTH
 
                 vqrystr = vqrystr & jan & SQL_equ_apst & If(cbx_month_1.Checked, Flag_On, Flag_off)
                 vqrystr = vqrystr & feb & SQL_equ_apst & If(cbx_month_2.Checked, Flag_On, Flag_off)

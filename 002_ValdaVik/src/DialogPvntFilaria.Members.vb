@@ -1,75 +1,75 @@
-' DialogPvntFilaria: the texts and grid columns its pieces use (the hidden table W.ap), the visit kinds, the
+' DialogPvntFilaria: the texts and grid columns its pieces use, the visit kinds, the
 ' connection and the SQL that writes the heartworm list back (values as parameters).
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntFilaria
 
   ''' <summary>
-  ''' 文字列 (W.ap)
+  ''' 文字列
   ''' </summary>
   Private NotInheritable Class StringD
-    Friend Shared ReadOnly ANIMAL_KIND_TEXT As String = W.ap.StringD_ANIMAL_KIND_TEXT()
-    Friend Shared ReadOnly C1FG_FILA_EVEN As String = W.ap.StringD_C1FG_FILA_EVEN()
-    Friend Shared ReadOnly C1FG_FILA_ODD As String = W.ap.StringD_C1FG_FILA_ODD()
-    Friend Shared ReadOnly CAUTION_VISIT_CARE As String = W.ap.StringD_CAUTION_VISIT_CARE()
-    Friend Shared ReadOnly CRITICAL_PREVENTION_ID As String = W.ap.StringD_CRITICAL_PREVENTION_ID()
-    Friend Shared ReadOnly CRITICAL_PREVENTION_ID_FILTER As String = W.ap.StringD_CRITICAL_PREVENTION_ID_FILTER()
-    Friend Shared ReadOnly CRITICAL_PREVENTION_NAME As String = W.ap.StringD_CRITICAL_PREVENTION_NAME()
-    Friend Shared ReadOnly DISP_ORDER As String = W.ap.StringD_DISP_ORDER()
-    Friend Shared ReadOnly DOG_CAT_FOX As String = W.ap.StringD_DOG_CAT_FOX()
-    Friend Shared ReadOnly DOG_FOX As String = W.ap.StringD_DOG_FOX()
-    Friend Shared ReadOnly EXECUTION_CONTENT As String = W.ap.StringD_EXECUTION_CONTENT()
-    Friend Shared ReadOnly EXECUTION_INS As String = W.ap.StringD_EXECUTION_INS()
-    Friend Shared ReadOnly FILARIA_KINDS As String = W.ap.StringD_FILARIA_KINDS()
-    Friend Shared ReadOnly FILARIA_VISIT_CARE As String = W.ap.StringD_FILARIA_VISIT_CARE()
-    Friend Shared ReadOnly FILA_ORDER_FILTER As String = W.ap.StringD_FILA_ORDER_FILTER()
-    Friend Shared ReadOnly FILA_ORDER_SORT As String = W.ap.StringD_FILA_ORDER_SORT()
-    Friend Shared ReadOnly FOX_CAT As String = W.ap.StringD_FOX_CAT()
-    Friend Shared ReadOnly INS_STR1 As String = W.ap.StringD_INS_STR1()
-    Friend Shared ReadOnly INS_STR2 As String = W.ap.StringD_INS_STR2()
-    Friend Shared ReadOnly INS_STR3 As String = W.ap.StringD_INS_STR3()
-    Friend Shared ReadOnly INS_STR4 As String = W.ap.StringD_INS_STR4()
-    Friend Shared ReadOnly INS_STR5 As String = W.ap.StringD_INS_STR5()
-    Friend Shared ReadOnly INS_STR6 As String = W.ap.StringD_INS_STR6()
-    Friend Shared ReadOnly INS_STR7 As String = W.ap.StringD_INS_STR7()
-    Friend Shared ReadOnly INS_STR8 As String = W.ap.StringD_INS_STR8()
-    Friend Shared ReadOnly INS_STR9 As String = W.ap.StringD_INS_STR9()
-    Friend Shared ReadOnly INS_STREND As String = W.ap.StringD_INS_STREND()
-    Friend Shared ReadOnly KIND_NAME_PET_ANIMAL As String = W.ap.StringD_KIND_NAME_PET_ANIMAL()
-    Friend Shared ReadOnly MSERR_SELECT_INF As String = W.ap.StringD_MSERR_SELECT_INF()
-    Friend Shared ReadOnly MSVALID_CLOSE_NO_SAVE As String = W.ap.StringD_MSVALID_CLOSE_NO_SAVE()
-    Friend Shared ReadOnly MSVALID_UPDATE As String = W.ap.StringD_MSVALID_UPDATE()
-    Friend Shared ReadOnly NO_VISIT_F As String = W.ap.StringD_NO_VISIT_F()
-    Friend Shared ReadOnly PET_ANIMAL_KIND_INACTIVE As String = W.ap.StringD_PET_ANIMAL_KIND_INACTIVE()
-    Friend Shared ReadOnly SQL_COMMA As String = W.ap.StringD_SQL_COMMA()
-    Friend Shared ReadOnly SQL_COMMA_QUOTE As String = W.ap.StringD_SQL_COMMA_QUOTE()
-    Friend Shared ReadOnly SQL_QUOTE As String = W.ap.StringD_SQL_QUOTE()
-    Friend Shared ReadOnly SS_SELECT_ALL As String = W.ap.StringD_SS_SELECT_ALL()
-    Friend Shared ReadOnly STR_GuideIcon As String = W.ap.StringD_STR_GuideIcon()
-    Friend Shared ReadOnly STR_GuideIconClose As String = W.ap.StringD_STR_GuideIconClose()
-    Friend Shared ReadOnly STR_GuideIconDelete As String = W.ap.StringD_STR_GuideIconDelete()
-    Friend Shared ReadOnly STR_GuideIconDeleteConfirm As String = W.ap.StringD_STR_GuideIconDeleteConfirm()
-    Friend Shared ReadOnly STR_GuideIconEdit As String = W.ap.StringD_STR_GuideIconEdit()
-    Friend Shared ReadOnly STR_VisitTypeA1 As String = W.ap.StringD_STR_VisitTypeA1()
-    Friend Shared ReadOnly STR_VisitTypeA2 As String = W.ap.StringD_STR_VisitTypeA2()
-    Friend Shared ReadOnly STR_VisitTypeC As String = W.ap.StringD_STR_VisitTypeC()
-    Friend Shared ReadOnly STR_VisitTypeF As String = W.ap.StringD_STR_VisitTypeF()
-    Friend Shared ReadOnly STR_VisitTypeF12 As String = W.ap.StringD_STR_VisitTypeF12()
-    Friend Shared ReadOnly VISIT_MONTHS As String = W.ap.StringD_VISIT_MONTHS()
-    Friend Shared ReadOnly VISIT_MONTHS_NONE As String = W.ap.StringD_VISIT_MONTHS_NONE()
+    Friend Shared ReadOnly ANIMAL_KIND_TEXT As String = "pet_kind"
+    Friend Shared ReadOnly C1FG_FILA_EVEN As String = "FilaEven"
+    Friend Shared ReadOnly C1FG_FILA_ODD As String = "FilaOdd"
+    Friend Shared ReadOnly CAUTION_VISIT_CARE As String = "注射"
+    Friend Shared ReadOnly CRITICAL_PREVENTION_ID As String = "fila_id"
+    Friend Shared ReadOnly CRITICAL_PREVENTION_ID_FILTER As String = "fila_id = "
+    Friend Shared ReadOnly CRITICAL_PREVENTION_NAME As String = "fila_name"
+    Friend Shared ReadOnly DISP_ORDER As String = "SNO"
+    Friend Shared ReadOnly DOG_CAT_FOX As String = "フェレット"
+    Friend Shared ReadOnly DOG_FOX As String = "犬"
+    Friend Shared ReadOnly EXECUTION_CONTENT As String = "fila_id"
+    Friend Shared ReadOnly EXECUTION_INS As String = " < 0"
+    Friend Shared ReadOnly FILARIA_KINDS As String = "pet_kind"
+    Friend Shared ReadOnly FILARIA_VISIT_CARE As String = "inject_flg"
+    Friend Shared ReadOnly FILA_ORDER_FILTER As String = "disp_order = "
+    Friend Shared ReadOnly FILA_ORDER_SORT As String = "disp_order"
+    Friend Shared ReadOnly FOX_CAT As String = "猫"
+    Friend Shared ReadOnly INS_STR1 As String = " ("
+    Friend Shared ReadOnly INS_STR2 As String = "fila_name"
+    Friend Shared ReadOnly INS_STR3 As String = ", pet_kind"
+    Friend Shared ReadOnly INS_STR4 As String = ", no_visit_flg"
+    Friend Shared ReadOnly INS_STR5 As String = ", inject_flg"
+    Friend Shared ReadOnly INS_STR6 As String = ", nextday_type"
+    Friend Shared ReadOnly INS_STR7 As String = ", intervals"
+    Friend Shared ReadOnly INS_STR8 As String = ", disp_order"
+    Friend Shared ReadOnly INS_STR9 As String = ", visit_months) VALUES ("
+    Friend Shared ReadOnly INS_STREND As String = ");"
+    Friend Shared ReadOnly KIND_NAME_PET_ANIMAL As String = "KIND_NAME"
+    Friend Shared ReadOnly MSERR_SELECT_INF As String = "行を選択してください。"
+    Friend Shared ReadOnly MSVALID_CLOSE_NO_SAVE As String = "変更した内容は保存されません。よろしいですか？"
+    Friend Shared ReadOnly MSVALID_UPDATE As String = "フィラリアの設定を登録します。よろしいですか？"
+    Friend Shared ReadOnly NO_VISIT_F As String = "no_visit_flg"
+    Friend Shared ReadOnly PET_ANIMAL_KIND_INACTIVE As String = "USE_FLG = 1"
+    Friend Shared ReadOnly SQL_COMMA As String = ", "
+    Friend Shared ReadOnly SQL_COMMA_QUOTE As String = ", '"
+    Friend Shared ReadOnly SQL_QUOTE As String = "'"
+    Friend Shared ReadOnly SS_SELECT_ALL As String = "SELECT * FROM "
+    Friend Shared ReadOnly STR_GuideIcon As String = "確認"
+    Friend Shared ReadOnly STR_GuideIconClose As String = "確認"
+    Friend Shared ReadOnly STR_GuideIconDelete As String = "削除"
+    Friend Shared ReadOnly STR_GuideIconDeleteConfirm As String = "削除の確認"
+    Friend Shared ReadOnly STR_GuideIconEdit As String = "編集"
+    Friend Shared ReadOnly STR_VisitTypeA1 As String = "指定"
+    Friend Shared ReadOnly STR_VisitTypeA2 As String = "推奨月"
+    Friend Shared ReadOnly STR_VisitTypeC As String = "選択"
+    Friend Shared ReadOnly STR_VisitTypeF As String = "ヶ月後"
+    Friend Shared ReadOnly STR_VisitTypeF12 As String = "1年後"
+    Friend Shared ReadOnly VISIT_MONTHS As String = "visit_months"
+    Friend Shared ReadOnly VISIT_MONTHS_NONE As String = "NULL"
   End Class
 
   Private NotInheritable Class StringH
-    Friend Shared ReadOnly INSERT As String = W.ap.StringH_INSERT()
+    Friend Shared ReadOnly INSERT As String = "INSERT INTO "
   End Class
 
-  'グリッドの列 (W.ap)
-  Private Shared ReadOnly GRID_FIL_CRITI_ID As String = W.ap.GRID_FIL_CRITI_ID()
-  Private Shared ReadOnly GRID_FIL_SEQUENCE_NUM As String = W.ap.GRID_FIL_SEQUENCE_NUM()
-  Private Shared ReadOnly GRD_FIL_CRITICALN As String = W.ap.GRD_FIL_CRITICALN()
-  Private Shared ReadOnly GRD_FIL_VIS_TYPE As String = W.ap.GRD_FIL_VIS_TYPE()
-  Private Shared ReadOnly GRD_FIL_VIS_MONT As String = W.ap.GRD_FIL_VIS_MONT()
-  Private Shared ReadOnly GRID_COLUMN_NOTHING_CHECKBOX As String = W.ap.GRID_COLUMN_NOTHING_CHECKBOX()
+  'グリッドの列
+  Private Shared ReadOnly GRID_FIL_CRITI_ID As String = "disp_order"
+  Private Shared ReadOnly GRID_FIL_SEQUENCE_NUM As String = "stripe"
+  Private Shared ReadOnly GRD_FIL_CRITICALN As String = "fila_name"
+  Private Shared ReadOnly GRD_FIL_VIS_TYPE As String = "nextday_type"
+  Private Shared ReadOnly GRD_FIL_VIS_MONT As String = "intervals"
+  Private Shared ReadOnly GRID_COLUMN_NOTHING_CHECKBOX As String = "no_visit_flg"
 
   ''' <summary>
   ''' 受診コンディション (次回日の種類)

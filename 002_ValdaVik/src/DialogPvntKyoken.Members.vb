@@ -1,38 +1,38 @@
-' DialogPvntKyoken: the SQL, column names and texts it uses (the hidden table W.ap), the connection, W.W's helpers and
+' DialogPvntKyoken: the SQL, column names and texts it uses, the connection, W.W's helpers and
 ' the SQL that writes the rabies list back (values as parameters).
 Imports System.Text
 
 Partial Public Class DialogPvntKyoken
 
-    'SQL・列名・文言 (W.ap)。追加・編集画面 (DialogPvntKyokenAddEdit) も同じ列名を使う
-    Friend Shared ReadOnly COL_ID As String = W.ap.Kyoken_COL_ID()
-    Friend Shared ReadOnly COL_ID_REF As String = W.ap.Kyoken_COL_ID_REF()
-    Friend Shared ReadOnly COL_NAME As String = W.ap.Kyoken_COL_NAME()
-    Friend Shared ReadOnly COL_NAME_REF As String = W.ap.Kyoken_COL_NAME_REF()
-    Friend Shared ReadOnly COL_NAME_RYAKU As String = W.ap.Kyoken_COL_NAME_RYAKU()
-    Friend Shared ReadOnly COL_SEQ As String = W.ap.Kyoken_COL_SEQ()
-    Friend Shared ReadOnly COMMA As String = W.ap.Kyoken_COMMA()
-    Friend Shared ReadOnly QUOTE As String = W.ap.Kyoken_QUOTE()
-    Friend Shared ReadOnly VALUES As String = W.ap.Kyoken_VALUES()
-    Friend Shared ReadOnly DA_W_MST_W_RET As String = W.ap.Kyoken_DA_W_MST_W_RET()
-    Friend Shared ReadOnly INS_W_MST_W As String = W.ap.Kyoken_INS_W_MST_W()
-    Friend Shared ReadOnly MST_PVNT_HC_NAME As String = W.ap.Kyoken_MST_PVNT_HC_NAME()
-    Friend Shared ReadOnly MST_PVNT_HC_SEQ As String = W.ap.Kyoken_MST_PVNT_HC_SEQ()
-    Friend Shared ReadOnly MST_PVNT_NAME_RYAKU As String = W.ap.Kyoken_MST_PVNT_NAME_RYAKU()
-    Friend Shared ReadOnly W_TOUROKU As String = W.ap.Kyoken_W_TOUROKU()
-    Friend Shared ReadOnly W_HENKOU As String = W.ap.Kyoken_W_HENKOU()
-    Friend Shared ReadOnly MSG_0004 As String = W.ap.Kyoken_MSG_0004()
-    Friend Shared ReadOnly MSG_0060 As String = W.ap.Kyoken_MSG_0060()
-    Friend Shared ReadOnly MSG_0081 As String = W.ap.Kyoken_MSG_0081()
-    Friend Shared ReadOnly MSG_0082 As String = W.ap.Kyoken_MSG_0082()
-    Friend Shared ReadOnly MSG_0085 As String = W.ap.Kyoken_MSG_0085()
-    Friend Shared ReadOnly MSG_0127 As String = W.ap.Kyoken_MSG_0127()
-    Friend Shared ReadOnly MSG_0128 As String = W.ap.Kyoken_MSG_0128()
-    Friend Shared ReadOnly MSG_0138 As String = W.ap.Kyoken_MSG_0138()
-    Friend Shared ReadOnly MSG_0139 As String = W.ap.Kyoken_MSG_0139()
-    Friend Shared ReadOnly MSG_0140 As String = W.ap.Kyoken_MSG_0140()
-    Friend Shared ReadOnly MSG_201 As String = W.ap.Kyoken_MSG_201()
-    Friend Shared ReadOnly MSG_203 As String = W.ap.Kyoken_MSG_203()
+    'SQL・列名・文言。追加・編集画面 (DialogPvntKyokenAddEdit) も同じ列名を使う
+    Friend Shared ReadOnly COL_ID As String = "hc_id"
+    Friend Shared ReadOnly COL_ID_REF As String = "hc_seq"
+    Friend Shared ReadOnly COL_NAME As String = "hc_name"
+    Friend Shared ReadOnly COL_NAME_REF As String = "hc_name"
+    Friend Shared ReadOnly COL_NAME_RYAKU As String = "hc_ryaku"
+    Friend Shared ReadOnly COL_SEQ As String = "hc_seq"
+    Friend Shared ReadOnly COMMA As String = ", "
+    Friend Shared ReadOnly QUOTE As String = "'"
+    Friend Shared ReadOnly VALUES As String = ") VALUES ("
+    Friend Shared ReadOnly DA_W_MST_W_RET As String = "SELECT * FROM "
+    Friend Shared ReadOnly INS_W_MST_W As String = "INSERT INTO "
+    Friend Shared ReadOnly MST_PVNT_HC_NAME As String = " (hc_name"
+    Friend Shared ReadOnly MST_PVNT_HC_SEQ As String = "hc_seq"
+    Friend Shared ReadOnly MST_PVNT_NAME_RYAKU As String = "hc_ryaku"
+    Friend Shared ReadOnly W_TOUROKU As String = "update_date"
+    Friend Shared ReadOnly W_HENKOU As String = ", GETDATE()"
+    Friend Shared ReadOnly MSG_0004 As String = "行を選択してください。"
+    Friend Shared ReadOnly MSG_0060 As String = "変更した内容は保存されません。よろしいですか？"
+    Friend Shared ReadOnly MSG_0081 As String = "保健所を追加しました。"
+    Friend Shared ReadOnly MSG_0082 As String = "保健所を変更しました。"
+    Friend Shared ReadOnly MSG_0085 As String = "最後の1件は削除できません。"
+    Friend Shared ReadOnly MSG_0127 As String = "保健所の一覧を登録します。よろしいですか？"
+    Friend Shared ReadOnly MSG_0128 As String = "「"
+    Friend Shared ReadOnly MSG_0138 As String = "」を削除します。よろしいですか？"
+    Friend Shared ReadOnly MSG_0139 As String = "削除の確認"
+    Friend Shared ReadOnly MSG_0140 As String = "」を削除しました。"
+    Friend Shared ReadOnly MSG_201 As String = "確認"
+    Friend Shared ReadOnly MSG_203 As String = "確認"
 
     ''' <summary>
     ''' 接続文字列

@@ -321,7 +321,7 @@ Public Class DialogPvntKyoken
                 cmd.CommandText = _creat_ins_sql(new_list)
                 If cmd.CommandText <> "" Then cmd.ExecuteNonQuery()
 
-                cmd.CommandText = _creat_upd_sql(mdt_hc_data.Select(COL_ID))
+                cmd.CommandText = _creat_upd_sql(mdt_hc_data.Select(Nothing, COL_ID))
                 If cmd.CommandText <> "" Then cmd.ExecuteNonQuery()
 
                 cmd.Transaction.Commit()

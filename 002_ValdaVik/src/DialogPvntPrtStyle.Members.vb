@@ -1,5 +1,5 @@
 ' DialogPvntPrtStyle: the members its pieces call: InitializeComponent and the components, the print position
-' preview, the messages (the hidden table W.ap), the connection and tables, the MST_PRT_SETTING and MST_PRT_POS
+' preview, the messages, the connection and tables, the MST_PRT_SETTING and MST_PRT_POS
 ' columns and the UPDATE it builds.
 Partial Class DialogPvntPrtStyle
 
@@ -40,10 +40,10 @@ Partial Class DialogPvntPrtStyle
     '次のコントロールへ
     Private Const ConstSendKeysNext As String = "{TAB}"
 
-    'メッセージ (W.ap)
-    Private Shared ReadOnly ConstMSGBOXTitle As String = W.ap.PrtStyle_ConstMSGBOXTitle()
+    'メッセージ
+    Private Shared ReadOnly ConstMSGBOXTitle As String = "確認"
     Private NotInheritable Class Messages
-        Friend Shared ReadOnly Msg_I013 As String = W.ap.PrtStyle_Msg_I013()
+        Friend Shared ReadOnly Msg_I013 As String = "印刷の設定を登録します。よろしいですか？"
     End Class
 
     ''' <summary>

@@ -1,18 +1,18 @@
-' DialogPvntVacChk: the column names, texts and table names it uses (the hidden table W.ap), the connection, the fee
+' DialogPvntVacChk: the column names, texts and table names it uses, the connection, the fee
 ' number's handler and the OK step.
 Partial Public Class DialogPvntVacChk
 
-    '列名・文言・テーブル名 (W.ap)
-    Private Shared ReadOnly C_CLM_NAME_VACCD As String = W.ap.VacChk_C_CLM_NAME_VACCD()
-    Private Shared ReadOnly C_CLM_NAME_VAC_CHK_STATUS As String = W.ap.VacChk_C_CLM_NAME_VAC_CHK_STATUS()
-    Private Shared ReadOnly C_CLM_NAME_VAC_KB As String = W.ap.VacChk_C_CLM_NAME_VAC_KB()
-    Private Shared ReadOnly C_CLM_NAME_VAC_NM As String = W.ap.VacChk_C_CLM_NAME_VAC_NM()
-    Private Shared ReadOnly C_CLM_NAME_VAC_STATUS As String = W.ap.VacChk_C_CLM_NAME_VAC_STATUS()
-    Private Shared ReadOnly C_CLM_NAME_VAC_TATE_GATE As String = W.ap.VacChk_C_CLM_NAME_VAC_TATE_GATE()
-    Private Shared ReadOnly C_CLM_NAME_VAC_YOKO_GATE As String = W.ap.VacChk_C_CLM_NAME_VAC_YOKO_GATE()
-    Private Shared ReadOnly DB_PCKMST As String = W.ap.VacChk_DB_PCKMST()
-    Private Shared ReadOnly DB_PCKPROC As String = W.ap.VacChk_DB_PCKPROC()
-    Private Shared ReadOnly M0001 As String = W.ap.VacChk_M0001()
+    '列名・文言・テーブル名
+    Private Shared ReadOnly C_CLM_NAME_VACCD As String = "vac_cd"
+    Private Shared ReadOnly C_CLM_NAME_VAC_CHK_STATUS As String = "vac_chk_status"
+    Private Shared ReadOnly C_CLM_NAME_VAC_KB As String = "vac_kb"
+    Private Shared ReadOnly C_CLM_NAME_VAC_NM As String = "vac_nm"
+    Private Shared ReadOnly C_CLM_NAME_VAC_STATUS As String = "vac_status"
+    Private Shared ReadOnly C_CLM_NAME_VAC_TATE_GATE As String = "tate_gate"
+    Private Shared ReadOnly C_CLM_NAME_VAC_YOKO_GATE As String = "yoko_gate"
+    Private Shared ReadOnly DB_PCKMST As String = "PCKMST"
+    Private Shared ReadOnly DB_PCKPROC As String = "PCKPROC"
+    Private Shared ReadOnly M0001 As String = "行を選択してください。"
 
     ''' <summary>
     ''' 接続文字列

@@ -43,53 +43,53 @@ Partial Public Class DialogPvntVaccine
     Private Const OTHER_KIND As String = "kind"
 
     '類別 (MST_PET_KIND)
-    Private Shared ReadOnly FILTER_PET_KIND As String = W.ap.fxn()
-    Private Shared ReadOnly SORT_PET_KIND As String = W.ap.fxo()
-    Private Shared ReadOnly COL_PET_KIND_NAME As String = W.ap.fxp()
-    Private Shared ReadOnly CAT_KIND As String = W.ap.bix()
-    Private Shared ReadOnly DOG_KIND As String = W.ap.biy()
-    Private Shared ReadOnly HAMSTER_KIND As String = W.ap.fxq()
-    Private Shared ReadOnly PARROT_KIND As String = W.ap.fxr()
-    Private Shared ReadOnly RABBIT_KIND As String = W.ap.fxs()
-    Private Shared ReadOnly HERON_KIND As String = W.ap.fxt()
+    Private Shared ReadOnly FILTER_PET_KIND As String = "USE_FLG = 1"
+    Private Shared ReadOnly SORT_PET_KIND As String = "SNO"
+    Private Shared ReadOnly COL_PET_KIND_NAME As String = "KIND_NAME"
+    Private Shared ReadOnly CAT_KIND As String = "猫"
+    Private Shared ReadOnly DOG_KIND As String = "犬"
+    Private Shared ReadOnly HAMSTER_KIND As String = "ハムスター"
+    Private Shared ReadOnly PARROT_KIND As String = "鳥"
+    Private Shared ReadOnly RABBIT_KIND As String = "ウサギ"
+    Private Shared ReadOnly HERON_KIND As String = "フェレット"
 
     'グリッドのスタイル
-    Private Shared ReadOnly CNS_ROW_SELECTED_NO As String = W.ap.fyc()
-    Private Shared ReadOnly CNS_ROW_SELECTED_YES As String = W.ap.fyd()
+    Private Shared ReadOnly CNS_ROW_SELECTED_NO As String = "RowSelectedNo"
+    Private Shared ReadOnly CNS_ROW_SELECTED_YES As String = "RowSelectedYes"
 
     'メッセージ
-    Private Shared ReadOnly CNS_MSGBOX_MST_PLEASE_CONFIRM As String = W.ap.CNS_MSGBOX_MST_PLEASE_CONFIRM()
-    Private Shared ReadOnly CNS_MSGBOX_MST_CANCEL_EDIT As String = W.ap.CNS_MSGBOX_MST_CANCEL_EDIT()
-    Private Shared ReadOnly CNS_MSGBOX_MST_ADD_VACCINE As String = W.ap.CNS_MSGBOX_MST_ADD_VACCINE()
-    Private Shared ReadOnly CNS_MSGBOX_MST_EDIT_VACCINE As String = W.ap.CNS_MSGBOX_MST_EDIT_VACCINE()
-    Private Shared ReadOnly CNS_MSGBOX_MST_PLEASE_SELECT_ROW As String = W.ap.CNS_MSGBOX_MST_PLEASE_SELECT_ROW()
-    Private Shared ReadOnly CNS_MSGBOX_MST_UNABLE_DELETE_VACCINE As String = W.ap.CNS_MSGBOX_MST_UNABLE_DELETE_VACCINE()
-    Private Shared ReadOnly CNS_MSGBOX_MST_WILL_YOU_DELETE As String = W.ap.bes()
-    Private Shared ReadOnly CNS_MSGBOX_MST_THE_ITEM As String = W.ap.bet()
-    Private Shared ReadOnly CNS_MSGBOX_MST_DELETE_VACCINE_COMPLETE As String = W.ap.bew()
-    Private Shared ReadOnly CNS_MSGBOX_TXT_CHECK As String = W.ap.bck()
-    Private Shared ReadOnly CNS_MSGBOX_TXT_CONFIRM As String = W.ap.bci()
-    Private Shared ReadOnly CNS_MSGBOX_TXT_DELETE As String = W.ap.glr()
-    Private Shared ReadOnly CNS_MSGBOX_TXT_DELETE_CHECK As String = W.ap.beu()
-    Private Shared ReadOnly CNS_MSGBOX_TXT_INFORMATION As String = W.ap.glu()
+    Private Shared ReadOnly CNS_MSGBOX_MST_PLEASE_CONFIRM As String = "ワクチンの設定を登録します。よろしいですか？"
+    Private Shared ReadOnly CNS_MSGBOX_MST_CANCEL_EDIT As String = "変更した内容は保存されません。よろしいですか？"
+    Private Shared ReadOnly CNS_MSGBOX_MST_ADD_VACCINE As String = "ワクチンを追加しました。"
+    Private Shared ReadOnly CNS_MSGBOX_MST_EDIT_VACCINE As String = "ワクチンを変更しました。"
+    Private Shared ReadOnly CNS_MSGBOX_MST_PLEASE_SELECT_ROW As String = "行を選択してください。"
+    Private Shared ReadOnly CNS_MSGBOX_MST_UNABLE_DELETE_VACCINE As String = "最後のワクチンは削除できません。"
+    Private Shared ReadOnly CNS_MSGBOX_MST_WILL_YOU_DELETE As String = "「"
+    Private Shared ReadOnly CNS_MSGBOX_MST_THE_ITEM As String = "」を削除します。よろしいですか？"
+    Private Shared ReadOnly CNS_MSGBOX_MST_DELETE_VACCINE_COMPLETE As String = "」を削除しました。"
+    Private Shared ReadOnly CNS_MSGBOX_TXT_CHECK As String = "確認"
+    Private Shared ReadOnly CNS_MSGBOX_TXT_CONFIRM As String = "確認"
+    Private Shared ReadOnly CNS_MSGBOX_TXT_DELETE As String = "削除"
+    Private Shared ReadOnly CNS_MSGBOX_TXT_DELETE_CHECK As String = "削除の確認"
+    Private Shared ReadOnly CNS_MSGBOX_TXT_INFORMATION As String = "お知らせ"
 
     '区分 (マスタの値と画面の表示)
-    Private Shared ReadOnly CNS_RDIO_VACCINE_GESHU As String = W.ap.CNS_RDIO_VACCINE_GESHU()
-    Private Shared ReadOnly CNS_RDIO_VACCINE_TOSHOU As String = W.ap.CNS_RDIO_VACCINE_TOSHOU()
-    Private Shared ReadOnly CNS_MST_ACTIVE As String = W.ap.CNS_MST_ACTIVE()
-    Private Shared ReadOnly CNS_MST_INACTIVE As String = W.ap.CNS_MST_INACTIVE()
-    Private Shared ReadOnly CNS_MST_MONTH As String = W.ap.CNS_MST_MONTH()
-    Private Shared ReadOnly CNS_MST_YEAR As String = W.ap.CNS_MST_YEAR()
-    Private Shared ReadOnly CNS_MST_DAY As String = W.ap.CNS_MST_DAY()
-    Private Shared ReadOnly CNS_MST_WEEK As String = W.ap.CNS_MST_WEEK()
-    Private Shared ReadOnly CNS_MST_OTHER As String = W.ap.CNS_MST_OTHER()
-    Private Shared ReadOnly CNS_RDIO_ACTIVE As String = W.ap.CNS_RDIO_ACTIVE()
-    Private Shared ReadOnly CNS_RDIO_INACTIVE As String = W.ap.CNS_RDIO_INACTIVE()
-    Private Shared ReadOnly CNS_RDIO_MONTH As String = W.ap.CNS_RDIO_MONTH()
-    Private Shared ReadOnly CNS_RDIO_YEAR As String = W.ap.CNS_RDIO_YEAR()
-    Private Shared ReadOnly CNS_RDIO_DAY As String = W.ap.CNS_RDIO_DAY()
-    Private Shared ReadOnly CNS_RDIO_WEEK As String = W.ap.CNS_RDIO_WEEK()
-    Private Shared ReadOnly CNS_RDIO_OTHER As String = W.ap.CNS_RDIO_OTHER()
+    Private Shared ReadOnly CNS_RDIO_VACCINE_GESHU As String = "伴侶動物"
+    Private Shared ReadOnly CNS_RDIO_VACCINE_TOSHOU As String = "屠畜予定"
+    Private Shared ReadOnly CNS_MST_ACTIVE As String = "1"
+    Private Shared ReadOnly CNS_MST_INACTIVE As String = "0"
+    Private Shared ReadOnly CNS_MST_MONTH As String = "M"
+    Private Shared ReadOnly CNS_MST_YEAR As String = "Y"
+    Private Shared ReadOnly CNS_MST_DAY As String = "D"
+    Private Shared ReadOnly CNS_MST_WEEK As String = "W"
+    Private Shared ReadOnly CNS_MST_OTHER As String = "O"
+    Private Shared ReadOnly CNS_RDIO_ACTIVE As String = "有効"
+    Private Shared ReadOnly CNS_RDIO_INACTIVE As String = "無効"
+    Private Shared ReadOnly CNS_RDIO_MONTH As String = "ヶ月"
+    Private Shared ReadOnly CNS_RDIO_YEAR As String = "年"
+    Private Shared ReadOnly CNS_RDIO_DAY As String = "日"
+    Private Shared ReadOnly CNS_RDIO_WEEK As String = "週"
+    Private Shared ReadOnly CNS_RDIO_OTHER As String = "その他"
 
 #End Region
 

@@ -34,9 +34,11 @@ Partial Public Class DialogPvntVaccineAddEdit
     ''' 画面の文言
     ''' </summary>
     Private NotInheritable Class CommonConst
-        Friend Shared ReadOnly Text_Samples_Add As String = W.ap.Text_Samples_Add()
-        Friend Shared ReadOnly Text_Samples_Edit As String = W.ap.Text_Samples_Edit()
-        Friend Shared ReadOnly BTN_TEXT_EDIT As String = W.ap.BTN_TEXT_EDIT()
+        Friend Shared ReadOnly Text_Samples_Add As String = "ワクチンの追加"
+        Friend Shared ReadOnly Text_Samples_Edit As String = "ワクチンの編集"
+        Friend Shared ReadOnly BTN_TEXT_EDIT As String = "変更"
+        ''' <summary>間隔の単位: 月 (DialogPvntVaccine の CNS_MST_MONTH と同じ値)</summary>
+        Friend Shared ReadOnly CNS_MST_MONTH As String = "M"
     End Class
 
     ''' <summary>
@@ -67,7 +69,7 @@ Partial Public Class DialogPvntVaccineAddEdit
             Next
             row.Item(PvntVacMstColumnName.FLD_VAC_ID) = minId - 1
             row.Item(PvntVacMstColumnName.FLD_USE_FLG) = 1
-            row.Item(PvntVacMstColumnName.FLD_INTERVAL_UNIT) = W.ap.CNS_MST_MONTH()
+            row.Item(PvntVacMstColumnName.FLD_INTERVAL_UNIT) = CommonConst.CNS_MST_MONTH
             row.Item(PvntVacMstColumnName.FLD_SORT_NO) = maxSort + 1
         End If
 

@@ -1,12 +1,12 @@
-' FormPvntFilaria: the notice texts its pieces use (the hidden table W.ap).
+' FormPvntFilaria: the notice texts its pieces use.
 Partial Public Class FormPvntFilaria
 
     ''' <summary>
-    ''' 通知の文言 (W.ap)
+    ''' 通知の文言
     ''' </summary>
     Private NotInheritable Class MsgStrings
-        Friend Shared ReadOnly NOTICE_INPUTTED As String = W.ap.MsgStrings_NOTICE_INPUTTED()
-        Friend Shared ReadOnly NOTICE_INPUTTED_MONTHLY_SETTING As String = W.ap.MsgStrings_NOTICE_INPUTTED_MONTHLY_SETTING()
+        Friend Shared ReadOnly NOTICE_INPUTTED As String = "フィラリアの設定を登録しました。"
+        Friend Shared ReadOnly NOTICE_INPUTTED_MONTHLY_SETTING As String = "フィラリアの推奨月を登録しました。"
     End Class
 
 End Class
