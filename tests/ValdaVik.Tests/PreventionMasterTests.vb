@@ -127,60 +127,135 @@ Public Class PreventionMasterTests
         End Using
     End Function
 
-    <Fact>
-    Public Sub Vaccines_ReadTheRowsAndStopAtHiddenText_AddEditShowsFee()
-        Sql("DELETE FROM MST_PVNT_VACCINE")
-        Sql("INSERT INTO MST_PVNT_VACCINE (vaccine_id, vaccine_name, period, use_flg, period_unit, remarks, vactype, sort_no) VALUES (1, 'DHPPi', 12, 1, 'M', '', 1, 1)")
-        Dim read As Integer = -1, after As Integer = -1, label As String = Nothing, addError As Exception = Nothing
-        Dim met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_pvnt", GetType(DialogPvntVaccine),
-                      Sub(f)
-                          Dim table = Member(Of DataTable)(f, "n_dt_mst_pvnt_vaccine")
-                          read = table.Rows.Count
-                          ' The add dialog as the add button opens it, on the list's working table.
-                          Using add As New DialogPvntVaccineAddEdit(table, "", Nothing)
-                              add.Show(f)
-                              Member(Of Label)(add, "lbl_ryokin_name").Text = "stale"
-                              Member(Of TextBox)(add, "tbx_ryokin_no").Text = "10001"
-                              label = Member(Of Label)(add, "lbl_ryokin_name").Text
-                              Member(Of TextBox)(add, "tbx_name").Text = "Rabies"
-                              Try
-                                  Press(add, "btn_ok")
-                              Catch ex As Exception
-                                  addError = ex
-                              End Try
-                          End Using
-                          after = table.Rows.Count
-                      End Sub)
-        ' The grid's style names are hidden text (W.ap), so Load stops after reading the rows.
-        Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntVaccine.DialogPvntVaccine_Load"))
-        Assert.Equal(1, read)
-        ' tbx_ryokin_no.TextChanged clears the fee labels; the fee lookup's column is hidden text.
-        Assert.Equal("", label)
-        ' A new row takes the month unit code, which is hidden text, so the add stops there.
-        Assert.True(addError IsNot Nothing AndAlso addError.StackTrace.Contains("Save_Data"), String.Join(" || ", met) & " || " & If(addError Is Nothing, "no error", addError.ToString()))
-        Assert.Equal(1, after)
-        Assert.Equal({"DHPPi"}, Names("SELECT vaccine_name FROM MST_PVNT_VACCINE"))
+    ''' <summary>The pet kinds the vaccine and heartworm lists offer (MST_PET_KIND: 犬, 猫 in use).</summary>
+    Private Shared Sub PetKinds()
+        Sql("DELETE FROM MST_PET_KIND")
+        Sql("INSERT INTO MST_PET_KIND (SNO, KIND_NAME, USE_FLG) VALUES (1, N'犬', 1), (2, N'猫', 1)")
+    End Sub
 
-        ' Antibody checks: the SELECTs are hidden and the dialog's catch shows the error; the first
-        ' pet kind (the combo's text) is read and its list, which the hidden SELECT left unfilled,
-        ' stops. A fee code that is not in the fee master is refused with its message.
-        met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_check", GetType(DialogPvntAntibodyExam),
-                  Sub(f)
-                      Member(Of TextBox)(f, "tbx_abt_ryokin_no").Text = "123"
-                      ScreenDriver.Handler(f, "tbx_abt_ryokin_no_Leave")
-                  End Sub)
+    ''' <summary>The vaccine list reads its two rows and the pet kinds in use; an edit with no row chosen
+    ''' is refused; the add dialog refuses an empty name, then adds a vaccine; OK saves the list.</summary>
+    <Fact>
+    Public Sub Vaccines_ListAddSave()
+        PetKinds()
+        Sql("DELETE FROM MST_PVNT_VACCINE")
+        Sql("INSERT INTO MST_PVNT_VACCINE (vaccine_id, vaccine_name, period, use_flg, period_unit, remarks, vactype, sort_no) VALUES (1, 'DHPPi', 12, 1, 'M', '', 1, 1), (2, 'Lepto', 6, 1, 'M', '', 1, 2)")
+        Dim listed As String() = Nothing, kinds As String() = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntVaccine)(Sub(f)
+                                         Press(f, "btn_vac_pvnt")
+                                         f.Close()
+                                     End Sub)
+            d.On(Of DialogPvntVaccineAddEdit)(Sub(a)
+                                                  Press(a, "btn_ok")
+                                                  Member(Of TextBox)(a, "tbx_name").Text = "Rabies"
+                                                  Member(Of ComboBox)(a, "cbbx_interval").SelectedIndex = 1
+                                                  Press(a, "btn_ok")
+                                              End Sub)
+            d.On(Of DialogPvntVaccine)(Sub(v)
+                                           Dim grid = Member(Of C1FlexGrid)(v, "c1fg_vac")
+                                           listed = GridColumn(grid, "vaccine_name")
+                                           kinds = Member(Of ComboBox)(v, "cbbx_kind").Items.Cast(Of String)().ToArray()
+                                           grid.Row = -1
+                                           Press(v, "btn_edit_item")
+                                           Press(v, "btn_add_item")
+                                           Press(v, "btn_ok")
+                                       End Sub)
+            d.Answers.Enqueue(DialogResult.OK)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_YoyakuShochi2_Click")
+            Assert.Empty(Origins(d))
+            Assert.Equal({"MessageBoxForm|お知らせ|行を選択してください。", "MessageBoxForm|確認|ワクチンの設定を登録します。よろしいですか？"}, d.Messages)
+        End Using
+        Assert.Equal({"DHPPi", "Lepto"}, listed)
+        Assert.Equal({"犬", "猫"}, kinds)
+        Assert.Equal({"DHPPi|12|M|1", "Lepto|6|M|2", "Rabies|1|M|3"}, RowTexts("SELECT vaccine_name, period, period_unit, sort_no FROM MST_PVNT_VACCINE ORDER BY sort_no"))
+    End Sub
+
+    ''' <summary>The antibody checks: the SELECTs are hidden and the dialog's catch shows the error; the
+    ''' first pet kind is read from the combo into the list's caption, and its list, which the hidden
+    ''' SELECT left without columns, stops. A fee code that is not in the fee master is refused.</summary>
+    <Fact>
+    Public Sub AntibodyChecks_PetKindCaption_StopAtHiddenSelect()
+        Dim caption As String = Nothing
+        Dim met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_check", GetType(DialogPvntAntibodyExam),
+                      Sub(f)
+                          caption = Member(Of Label)(f, "lbl_abt_cap").Text
+                          Member(Of TextBox)(f, "tbx_abt_ryokin_no").Text = "123"
+                          ScreenDriver.Handler(f, "tbx_abt_ryokin_no_Leave")
+                      End Sub)
+        Assert.Equal("抗体検査項目（犬）", caption)
         Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|ExecuteReader: CommandText property has not been initialized"))
         Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|エラー|入力された料金コードは料金マスタにありません。"))
         Assert.Contains(met, Function(m) m.Contains("at ValdaVik.DialogPvntAntibodyExam.DispAbtExaminfo"))
-        Assert.DoesNotContain(met, Function(m) m.Contains("at ValdaVik.DialogPvntAntibodyExam.cbbx_pet_kind_SelectedIndexChanged"))
+        Assert.DoesNotContain(met, Function(m) m.StartsWith("SyntaxErrorException"))
     End Sub
 
+    ''' <summary>The heartworm list shows its two drugs with their next-visit kinds; an edit with no row
+    ''' chosen is refused; the first drug is deleted and the other moves up; OK saves the list.</summary>
     <Fact>
-    Public Sub Heartworm_StopsAtHiddenText()
-        Dim met = Run("btn_YoyakuShochi3_Click", GetType(FormPvntFilaria), "btn_drug", GetType(DialogPvntFilaria))
-        Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntFilaria.DialogPvntFilaria_Load"))
-        met = Run("btn_YoyakuShochi3_Click", GetType(FormPvntFilaria), "btn_recmd_month", GetType(DialogPvntFilaMonth))
-        Assert.Contains(met, Function(m) m.StartsWith("SqlException at ValdaVik.DialogPvntFilaMonth.DialogPvntFilaMonth_Load"))
+    Public Sub Heartworm_ListDeleteSave()
+        PetKinds()
+        Sql("DELETE FROM MST_PVNT_FILARIA")
+        Sql("INSERT INTO MST_PVNT_FILARIA (fila_id, fila_name, pet_kind, no_visit_flg, inject_flg, nextday_type, intervals, disp_order) VALUES (1, 'Cardomec', N'犬', 0, 0, 0, -1, 1), (2, 'Milbemycin', N'犬', 0, 1, 3, 6, 2)")
+        Dim listed As String() = Nothing, visits As String() = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntFilaria)(Sub(f)
+                                         Press(f, "btn_drug")
+                                         f.Close()
+                                     End Sub)
+            d.On(Of DialogPvntFilaria)(Sub(h)
+                                           Dim grid = Member(Of C1FlexGrid)(h, "c1fg_fila")
+                                           listed = GridColumn(grid, "fila_name")
+                                           visits = GridColumn(grid, "nextday_type")
+                                           grid.Row = -1
+                                           Press(h, "btn_edit_item")
+                                           grid.Row = grid.Rows.Fixed
+                                           Press(h, "btn_delete_item")
+                                           Press(h, "btn_ok")
+                                       End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.Yes}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_YoyakuShochi3_Click")
+            Assert.Empty(Origins(d))
+            Assert.Equal("MessageBoxForm|編集|行を選択してください。", d.Messages(0))
+            Assert.Contains("フィラリア設定（Cardomec）を削除します。", d.Messages(1))
+            Assert.Equal("MessageBoxForm|確認|フィラリアの設定を登録します。よろしいですか？", d.Messages(2))
+        End Using
+        Assert.Equal({"Cardomec", "Milbemycin"}, listed)
+        Assert.Equal({"選択", "6ヶ月後"}, visits)
+        Assert.Equal({"2|Milbemycin|1"}, RowTexts("SELECT fila_id, fila_name, disp_order FROM MST_PVNT_FILARIA"))
+    End Sub
+
+    ''' <summary>The heartworm months: the stored months are checked; two are changed, a first OK is
+    ''' answered No (nothing written), the second saves.</summary>
+    <Fact>
+    Public Sub HeartwormMonths_LoadAndSave()
+        Sql("DELETE FROM MST_PVNT_PRT_FILA_MONTH")
+        Sql("INSERT INTO MST_PVNT_PRT_FILA_MONTH (month_04, month_05) VALUES (1, 1)")
+        Dim shown As String = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntFilaria)(Sub(f)
+                                         Press(f, "btn_recmd_month")
+                                         f.Close()
+                                     End Sub)
+            d.On(Of DialogPvntFilaMonth)(Sub(m)
+                                             shown = String.Join("|", Member(Of CheckBox)(m, "cbx_month_3").Checked, Member(Of CheckBox)(m, "cbx_month_4").Checked,
+                                                                 Member(Of CheckBox)(m, "cbx_month_5").Checked, Member(Of CheckBox)(m, "cbx_month_6").Checked)
+                                             Member(Of CheckBox)(m, "cbx_month_4").Checked = False
+                                             Member(Of CheckBox)(m, "cbx_month_6").Checked = True
+                                             Press(m, "btn_ok")
+                                             Press(m, "btn_ok")
+                                         End Sub)
+            d.Answers.Enqueue(DialogResult.No)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_YoyakuShochi3_Click")
+            Assert.Empty(Origins(d))
+            Assert.Equal(2, d.Messages.Where(Function(m) m = "MessageBoxForm|確認|フィラリアの推奨月を登録します。よろしいですか？").Count())
+        End Using
+        Assert.Equal("False|True|True|False", shown)
+        Assert.Equal({"False|False|True|True"}, RowTexts("SELECT month_03, month_04, month_05, month_06 FROM MST_PVNT_PRT_FILA_MONTH"))
     End Sub
 
     <Fact>
@@ -189,15 +264,46 @@ Public Class PreventionMasterTests
         Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.FormPvntNomi.FormPvntNomi_Load"))
     End Sub
 
+    ''' <summary>The health centres: the two stored centres are listed; an edit with no row chosen is
+    ''' refused; the add dialog refuses an empty name, then adds a centre; OK saves the list in its order.</summary>
     <Fact>
-    Public Sub Rabies_HealthCentresPostponeManufacturers_StopAtHiddenText_ManufacturerAddOpens()
+    Public Sub Rabies_HealthCentres_ListAddSave()
+        Sql("DELETE FROM MST_PVNT_HEALTH_CENTER")
+        Sql("INSERT INTO MST_PVNT_HEALTH_CENTER (hc_id, hc_name, hc_seq) VALUES (1, N'中央保健所', 1), (2, N'北保健所', 2)")
+        Dim listed As String() = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntKyoken)(Sub(f)
+                                        Press(f, "btn_hc")
+                                        f.Close()
+                                    End Sub)
+            d.On(Of DialogPvntKyokenAddEdit)(Sub(a)
+                                                 Press(a, "btn_ok")
+                                                 Member(Of TextBox)(a, "tbx_name").Text = "南保健所"
+                                                 Press(a, "btn_ok")
+                                             End Sub)
+            d.On(Of DialogPvntKyoken)(Sub(k)
+                                          Dim grid = Member(Of C1FlexGrid)(k, "c1fg_hc")
+                                          listed = GridColumn(grid, "hc_name")
+                                          grid.Row = -1
+                                          Press(k, "btn_edit_item")
+                                          Press(k, "btn_add_item")
+                                          Press(k, "btn_ok")
+                                      End Sub)
+            d.Answers.Enqueue(DialogResult.OK)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_YoyakuShochi5_Click")
+            Assert.Empty(Origins(d))
+            Assert.Equal({"MessageBoxForm|確認|行を選択してください。", "MessageBoxForm|確認|保健所の一覧を登録します。よろしいですか？"}, d.Messages)
+        End Using
+        Assert.Equal({"中央保健所", "北保健所"}, listed)
+        Assert.Equal({"中央保健所|1", "北保健所|2", "南保健所|3"}, RowTexts("SELECT hc_name, hc_seq FROM MST_PVNT_HEALTH_CENTER ORDER BY hc_seq"))
+    End Sub
+
+    <Fact>
+    Public Sub Rabies_PostponeManufacturers_StopAtHiddenText_ManufacturerAddOpens()
         Dim rows As Integer = -1
-        Dim met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_hc", GetType(DialogPvntKyoken),
-                      Sub(f) rows = Member(Of DataTable)(f, "mdt_hc_data").Rows.Count)
-        ' The SELECT is hidden text: Load's catch leaves the list empty.
-        Assert.Empty(met)
-        Assert.Equal(0, rows)
-        ' The manufacturers' list is empty the same way; its add dialog comes up with its captions.
+        Dim met As String()
+        ' The manufacturers' list is hidden text, so it is empty; its add dialog comes up with its captions.
         Dim shown As String = Nothing
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_manufacturer", GetType(DialogPvntKyokenManufacturer),
                   Sub(f)
