@@ -8,9 +8,9 @@ Partial Public Class DialogPvntNekoKensaCoAddEdit
     Private Shared ReadOnly Const_Henkou As String = "変更"
 
     'MST_PVNT_PRT_NEKO_KENSA_CO の列 (DialogPvntNekoKensaCo と同じ列)
-    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Id As String = W.ap.seq_()
-    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Name As String = W.ap.一般名()
-    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Comment As String = W.ap.検査項目名()
-    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Display_Order As String = W.ap.印字順()
+    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Id As String = "seq"
+    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Name As String = "general_name"
+    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Comment As String = "kensa_item_name"
+    Private Shared ReadOnly Lng_Pvnt_Neko_Kensa_Ti_Display_Order As String = "seq"
 
 End Class
