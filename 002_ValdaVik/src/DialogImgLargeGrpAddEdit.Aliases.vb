@@ -1,31 +1,31 @@
-' DialogImgLargeGrpAddEdit: the column names, captions and messages its pieces use (the hidden table W.ap) and
+' DialogImgLargeGrpAddEdit: the column names, captions and messages its pieces use and
 ' W.W's helpers (quaravel).
 Partial Class DialogImgLargeGrpAddEdit
 
     Private NotInheritable Class field
         Friend Shared ReadOnly Property _CATEGORY_ID() As String
             Get
-                Return Global.W.ap._CATEGORY_ID()
+                Return "img_category_id"
             End Get
         End Property
         Friend Shared ReadOnly Property _LARGE_GROUP_NAME() As String
             Get
-                Return Global.W.ap._LARGE_GROUP_NAME()
+                Return "img_large_grp"
             End Get
         End Property
         Friend Shared ReadOnly Property _DELETE_FLAG() As String
             Get
-                Return Global.W.ap._DELETE_FLAG()
+                Return "delete_flag"
             End Get
         End Property
         Friend Shared ReadOnly Property _LARGE_GROUP_ID() As String
             Get
-                Return Global.W.ap._LARGE_GROUP_ID()
+                Return "img_large_grp_id"
             End Get
         End Property
         Friend Shared ReadOnly Property _LARGE_GROUP_SORT_NUM() As String
             Get
-                Return Global.W.ap._LARGE_GROUP_SORT_NUM()
+                Return "disp_order"
             End Get
         End Property
     End Class
@@ -33,40 +33,40 @@ Partial Class DialogImgLargeGrpAddEdit
     Private NotInheritable Class Message
         Friend Shared ReadOnly Property dialog_title_add_large_grp() As String
             Get
-                Return Global.W.ap.dialog_title_add_large_grp()
+                Return "大分類の追加"
             End Get
         End Property
         Friend Shared ReadOnly Property dialog_title_edit_large_grp() As String
             Get
-                Return Global.W.ap.dialog_title_edit_large_grp()
+                Return "大分類の編集"
             End Get
         End Property
         Friend Shared ReadOnly Property err_exist_a() As String
             Get
-                Return Global.W.ap.err_exist_a()
+                Return "「"
             End Get
         End Property
         Friend Shared ReadOnly Property err_exist_b() As String
             Get
-                Return Global.W.ap.err_exist_b()
+                Return "」は既に登録されています。"
             End Get
         End Property
         Friend Shared ReadOnly Property dialog_title_err_add_record_to_db() As String
             Get
-                Return Global.W.ap.dialog_title_err_add_record_to_db()
+                Return "登録エラー"
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property label_file_edit() As String
         Get
-            Return Global.W.ap.label_file_edit()
+            Return "変更"
         End Get
     End Property
 
     Private Shared ReadOnly Property label_file_regist() As String
         Get
-            Return Global.W.ap.label_file_regist()
+            Return "登録"
         End Get
     End Property
 

@@ -19,32 +19,33 @@ Partial Class FormDmComment
     Private Const into As String = "INTO "
     Private Const cmt As String = ";"
 
-    ' 文字列リソース (W.ap)
-    Private Shared ReadOnly COL_CO_ID As String = CStr(Global.W.ap.COL_CO_ID)
-    Private Shared ReadOnly COL_CO_ID_DESC As String = CStr(Global.W.ap.COL_CO_ID_DESC)
-    Private Shared ReadOnly COL_CO_ID_SQL As String = CStr(Global.W.ap.COL_CO_ID_SQL)
-    Private Shared ReadOnly COL_CO_SYO As String = CStr(Global.W.ap.COL_CO_SYO)
-    Private Shared ReadOnly COL_CO_KAI As String = CStr(Global.W.ap.COL_CO_KAI)
-    Private Shared ReadOnly COL_KOFU_AGE As String = CStr(Global.W.ap.COL_KOFU_AGE)
-    Private Shared ReadOnly FLT_CO_TYPE As String = CStr(Global.W.ap.FLT_CO_TYPE)
-    Private Shared ReadOnly DISP_KBN_A As String = CStr(Global.W.ap.DISP_KBN_A)
-    Private Shared ReadOnly DISP_KBN_H As String = CStr(Global.W.ap.DISP_KBN_H)
-    Private Shared ReadOnly DISP_KBN_G As String = CStr(Global.W.ap.DISP_KBN_G)
-    Private Shared ReadOnly DISP_KBN_P As String = CStr(Global.W.ap.DISP_KBN_P)
-    Private Shared ReadOnly DISP_KBN_OG As String = CStr(Global.W.ap.DISP_KBN_OG)
-    Private Shared ReadOnly DISP_KBN_OR As String = CStr(Global.W.ap.DISP_KBN_OR)
-    Private Shared ReadOnly M_YESNO_RETURN As String = CStr(Global.W.ap.M_YESNO_RETURN)
-    Private Shared ReadOnly M_YESNO_RETURN_TITLE As String = CStr(Global.W.ap.M_YESNO_RETURN_TITLE)
-    Private Shared ReadOnly M_YESNO_TITLE As String = CStr(Global.W.ap.M_YESNO_TITLE)
-    Private Shared ReadOnly M_YESNO_UPDATE As String = CStr(Global.W.ap.M_YESNO_UPDATE)
-    Private Shared ReadOnly NOTICE_DELETE_CHECK As String = CStr(Global.W.ap.NOTICE_DELETE_CHECK)
-    Private Shared ReadOnly NOTICE_DELETE_CHECK2 As String = CStr(Global.W.ap.NOTICE_DELETE_CHECK2)
-    Private Shared ReadOnly NOTICE_DELETE_SAVE_ERROR As String = CStr(Global.W.ap.NOTICE_DELETE_SAVE_ERROR)
-    Private Shared ReadOnly NOTICE_DELETE_TITLE As String = CStr(Global.W.ap.NOTICE_DELETE_TITLE)
-    Private Shared ReadOnly NOTICE_NOTE_DB_DELETE_SUCESS As String = CStr(Global.W.ap.NOTICE_NOTE_DB_DELETE_SUCESS)
-    Private Shared ReadOnly NOTICE_NOTE_DB_INSERT_SUCESS As String = CStr(Global.W.ap.NOTICE_NOTE_DB_INSERT_SUCESS)
-    Private Shared ReadOnly NOTICE_NOTE_DB_UPDATE_SUCESS As String = CStr(Global.W.ap.NOTICE_NOTE_DB_UPDATE_SUCESS)
-    Private Shared ReadOnly NOTICE_NOTE_DM_CO As String = CStr(Global.W.ap.NOTICE_NOTE_DM_CO)
-    Private Shared ReadOnly NOTICE_NOTE_ROW_NO_SELECTED As String = CStr(Global.W.ap.NOTICE_NOTE_ROW_NO_SELECTED)
+    ' 文字列と列名
+    Private Shared ReadOnly COL_CO_ID As String = "ID"
+    Private Shared ReadOnly COL_CO_ID_DESC As String = "ID DESC"
+    Private Shared ReadOnly COL_CO_ID_SQL As String = "ID"
+    Private Shared ReadOnly COL_CO_SYO As String = "TITLE"
+    Private Shared ReadOnly COL_CO_KAI As String = "TEXT_HEADER"
+    Private Shared ReadOnly COL_KOFU_AGE As String = "TEXT_COMMENT"
+    Private Const COL_CO_TYPE As String = "TYPE"
+    Private Shared ReadOnly FLT_CO_TYPE As String = "TYPE = '"
+    Private Shared ReadOnly DISP_KBN_A As String = "ワクチン"
+    Private Shared ReadOnly DISP_KBN_H As String = "健康診断"
+    Private Shared ReadOnly DISP_KBN_G As String = "誕生日"
+    Private Shared ReadOnly DISP_KBN_P As String = "フィラリア"
+    Private Shared ReadOnly DISP_KBN_OG As String = "お礼（初診）"
+    Private Shared ReadOnly DISP_KBN_OR As String = "お礼（再診）"
+    Private Shared ReadOnly M_YESNO_RETURN As String = "変更内容が保存されていません。閉じてもよろしいですか？"
+    Private Shared ReadOnly M_YESNO_RETURN_TITLE As String = "確認"
+    Private Shared ReadOnly M_YESNO_TITLE As String = "保存の確認"
+    Private Shared ReadOnly M_YESNO_UPDATE As String = "DMコメントを保存します。よろしいですか？"
+    Private Shared ReadOnly NOTICE_DELETE_CHECK As String = "「"
+    Private Shared ReadOnly NOTICE_DELETE_CHECK2 As String = "」を削除します。よろしいですか？"
+    Private Shared ReadOnly NOTICE_DELETE_SAVE_ERROR As String = "コメント種別ごとに1件以上のコメントが必要です。"
+    Private Shared ReadOnly NOTICE_DELETE_TITLE As String = "削除の確認"
+    Private Shared ReadOnly NOTICE_NOTE_DB_DELETE_SUCESS As String = "DMコメントを削除しました。"
+    Private Shared ReadOnly NOTICE_NOTE_DB_INSERT_SUCESS As String = "DMコメントを追加しました。"
+    Private Shared ReadOnly NOTICE_NOTE_DB_UPDATE_SUCESS As String = "DMコメントを変更しました。"
+    Private Shared ReadOnly NOTICE_NOTE_DM_CO As String = "DMコメント"
+    Private Shared ReadOnly NOTICE_NOTE_ROW_NO_SELECTED As String = "コメントを選択してください。"
 
 End Class

@@ -316,7 +316,7 @@ Public Class FormDmComment
         With Me.c1fg_comment 'コメント
 
             Dim type_name As String = CStr(c1fg_type.Item(c1fg_type.Row, "コメント種別"))
-            Dim syo As String = CStr(.Item(.Row, SYO)) ' Dmコメント
+            Dim syo As String = CStr(.Item(.Row, COL_CO_SYO)) ' Dmコメント
 
             ' 選択行がヘッダーや、データの無い行を選択中の場合は処理終了
             If .Row < .Rows.Fixed Then
@@ -468,6 +468,7 @@ Public Class FormDmComment
             Dim Co_syo_sql As String = CStr(datarow.Item(COL_CO_SYO)).Replace("'", "''")
             Dim Co_kai_sql As String = CStr(datarow.Item(COL_CO_KAI)).Replace("'", "''")
             Dim kofu_age As String = CStr(datarow.Item(COL_KOFU_AGE)).Replace("'", "''")
+            Dim co_type As String = CStr(datarow.Item(COL_CO_TYPE)).Replace("'", "''")
 
             ' One INSERT per row is appended, and the whole batch runs in a single
             ' ExecuteNonQuery.
@@ -476,11 +477,13 @@ Public Class FormDmComment
             sqlCmd.Append(cms & COL_CO_SYO) 'DM項目
             sqlCmd.Append(cms & COL_CO_KAI)
             sqlCmd.Append(cms & COL_KOFU_AGE)
+            sqlCmd.Append(cms & COL_CO_TYPE)
             sqlCmd.Append(vls) 'レコードのフィールドを入力
             sqlCmd.Append(QUOTE & Co_id_sql & QUOTE) 'マスタID
             sqlCmd.Append(cms & QUOTE & Co_syo_sql & QUOTE) 'DM項目
             sqlCmd.Append(cms & QUOTE & Co_kai_sql & QUOTE)
             sqlCmd.Append(cms & QUOTE & kofu_age & QUOTE)
+            sqlCmd.Append(cms & QUOTE & co_type & QUOTE)
             sqlCmd.Append(rpa & cmt)
 
         Next

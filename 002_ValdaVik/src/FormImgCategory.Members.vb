@@ -1,261 +1,261 @@
-' FormImgCategory: the members its pieces call: the texts and column names (the hidden table W.ap), the shared
+' FormImgCategory: the members its pieces call: the texts and column names, the shared
 ' tables, the queries, the saving and the grids' set-up.
 Partial Class FormImgCategory
 
     Private NotInheritable Class BaseInfo
         Friend Shared ReadOnly Property CAPTION_E001() As String
             Get
-                Return Global.W.ap.CAPTION_E001()
+                Return "カテゴリ削除"
             End Get
         End Property
         Friend Shared ReadOnly Property TEXT_D002() As String
             Get
-                Return Global.W.ap.TEXT_D002()
+                Return "「"
             End Get
         End Property
         Friend Shared ReadOnly Property MESSAGE_I009() As String
             Get
-                Return Global.W.ap.MESSAGE_I009()
+                Return "」とその分類をすべて削除します。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property DLG_CAPTION_YESNO() As String
             Get
-                Return Global.W.ap.DLG_CAPTION_YESNO()
+                Return "削除の確認"
             End Get
         End Property
         Friend Shared ReadOnly Property COL_in4_GrpCodeCategory() As String
             Get
-                Return Global.W.ap.COL_in4_GrpCodeCategory()
+                Return "img_category_id = "
             End Get
         End Property
         Friend Shared ReadOnly Property COL_in4_LargeGroupCode() As String
             Get
-                Return Global.W.ap.COL_in4_LargeGroupCode()
+                Return "img_large_grp_id = "
             End Get
         End Property
         Friend Shared ReadOnly Property CONJ_OR() As String
             Get
-                Return Global.W.ap.CONJ_OR()
+                Return ", "
             End Get
         End Property
         Friend Shared ReadOnly Property COL_in4_SmallGroupCode() As String
             Get
-                Return Global.W.ap.COL_in4_SmallGroupCode()
+                Return "img_small_grp_id = "
             End Get
         End Property
         Friend Shared ReadOnly Property COL_in4_ID() As String
             Get
-                Return Global.W.ap.COL_in4_ID()
+                Return "disp_order"
             End Get
         End Property
         Friend Shared ReadOnly Property TEXT_D004() As String
             Get
-                Return Global.W.ap.TEXT_D004()
+                Return "」を削除しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property TEXT_D001() As String
             Get
-                Return Global.W.ap.TEXT_D001()
+                Return "大分類を追加しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property TEXT_D003() As String
             Get
-                Return Global.W.ap.TEXT_D003()
+                Return "大分類を変更しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property CAPTION_E003() As String
             Get
-                Return Global.W.ap.CAPTION_E003()
+                Return "大分類削除"
             End Get
         End Property
         Friend Shared ReadOnly Property MESSAGE_I010() As String
             Get
-                Return Global.W.ap.MESSAGE_I010()
+                Return "」とその分類をすべて削除します。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property TEXT_D005() As String
             Get
-                Return Global.W.ap.TEXT_D005()
+                Return "中分類を追加しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property TEXT_D006() As String
             Get
-                Return Global.W.ap.TEXT_D006()
+                Return "中分類を変更しました。"
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property gcn_c1fg_col_img_category_cd() As String
         Get
-            Return Global.W.ap.gcn_c1fg_col_img_category_cd()
+            Return "grp_code"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_caption_confirm() As String
         Get
-            Return Global.W.ap.gcn_caption_confirm()
+            Return "確認"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_caption_sys_name() As String
         Get
-            Return Global.W.ap.gcn_caption_sys_name()
+            Return "画像カテゴリ設定"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_col_nm_img_category_cd() As String
         Get
-            Return Global.W.ap.gcn_col_nm_img_category_cd()
+            Return "img_category_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_col_nm_img_category_nm() As String
         Get
-            Return Global.W.ap.gcn_col_nm_img_category_nm()
+            Return "img_category"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_col_nm_img_category_seq() As String
         Get
-            Return Global.W.ap.gcn_col_nm_img_category_seq()
+            Return "disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_get_schema_nm() As String
         Get
-            Return Global.W.ap.gcn_get_schema_nm()
+            Return "dbo."
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_message_close_confirm() As String
         Get
-            Return Global.W.ap.gcn_message_close_confirm()
+            Return "変更内容が保存されていません。閉じてもよろしいですか？"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_message_notice_insert() As String
         Get
-            Return Global.W.ap.gcn_message_notice_insert()
+            Return "カテゴリを追加しました。"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_message_notice_update() As String
         Get
-            Return Global.W.ap.gcn_message_notice_update()
+            Return "カテゴリを変更しました。"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_message_post_confirm() As String
         Get
-            Return Global.W.ap.gcn_message_post_confirm()
+            Return "画像カテゴリを保存します。よろしいですか？"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_order_by_img_category_sort() As String
         Get
-            Return Global.W.ap.gcn_order_by_img_category_sort()
+            Return " ORDER BY disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_order_by_img_large_grp_sort() As String
         Get
-            Return Global.W.ap.gcn_order_by_img_large_grp_sort()
+            Return " ORDER BY img_category_id, disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_order_by_img_other_grp_sort() As String
         Get
-            Return Global.W.ap.gcn_order_by_img_other_grp_sort()
+            Return " ORDER BY img_small_grp_id, disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_order_by_img_small_grp_sort() As String
         Get
-            Return Global.W.ap.gcn_order_by_img_small_grp_sort()
+            Return " ORDER BY img_large_grp_id, disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property gcn_where_img_category_cd() As String
         Get
-            Return Global.W.ap.gcn_where_img_category_cd()
+            Return "img_category_id = {0}"
         End Get
     End Property
 
     Private Shared ReadOnly Property COL_GrpCode() As String
         Get
-            Return Global.W.ap.COL_GrpCode()
+            Return "grp_code"
         End Get
     End Property
 
     Private Shared ReadOnly Property COL_GrpName() As String
         Get
-            Return Global.W.ap.COL_GrpName()
+            Return "grp_name"
         End Get
     End Property
 
     Private Shared ReadOnly Property COL_ID() As String
         Get
-            Return Global.W.ap.COL_ID()
+            Return "grp_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property COL_in4_CatCd() As String
         Get
-            Return Global.W.ap.COL_in4_CatCd()
+            Return "img_other_grp_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property COL_in4_GrpName() As String
         Get
-            Return Global.W.ap.COL_in4_GrpName()
+            Return "img_other_grp"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_LgCatCd() As String
         Get
-            Return Global.W.ap.SCol_LgCatCd()
+            Return "img_category_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_LgCode() As String
         Get
-            Return Global.W.ap.SCol_LgCode()
+            Return "img_large_grp_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_LgID() As String
         Get
-            Return Global.W.ap.SCol_LgID()
+            Return "disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_LgName() As String
         Get
-            Return Global.W.ap.SCol_LgName()
+            Return "img_large_grp"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_MdCode() As String
         Get
-            Return Global.W.ap.SCol_MdCode()
+            Return "img_small_grp_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_MdID() As String
         Get
-            Return Global.W.ap.SCol_MdID()
+            Return "disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_MdName() As String
         Get
-            Return Global.W.ap.SCol_MdName()
+            Return "img_small_grp"
         End Get
     End Property
 
     Private Shared ReadOnly Property SCol_OtID() As String
         Get
-            Return Global.W.ap.SCol_OtID()
+            Return "disp_order"
         End Get
     End Property
 

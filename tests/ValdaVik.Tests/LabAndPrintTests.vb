@@ -194,26 +194,40 @@ Public Class LabAndPrintTests
     End Sub
 
     <Fact>
-    Public Sub DmComment_TypeGridShowsItsRowsAndAnswersAClick()
-        Using comment As New ValdaVik.FormDmComment
-            comment.CreateControl()
-            ' Load reads MST_DM_COMMENT and puts the six comment kinds in the left grid; selecting the first
-            ' raises SelChange, whose comment filter is hidden text (W.ap): the handler stops there.
-            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(comment, "FormDmComment_Load", comment, EventArgs.Empty))
-            Assert.IsType(Of SyntaxErrorException)(stop1.InnerException)
-            Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(comment, "c1fg_type")
-            Assert.Equal(grid.Rows.Fixed + 6, grid.Rows.Count)
-            ' A click on the fourth kind selects it through the grid's own events.
-            Dim before As Integer = 0
-            AddHandler grid.BeforeSelChange, Sub(s, e) before += 1
-            Dim rc = grid.GetCellRect(grid.Rows.Fixed + 3, grid.Cols.Count - 1)
-            Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Flags)
-            Dim stop2 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() onMouseDown.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, rc.X + 2, rc.Y + 2, 0)}))
-            Assert.IsType(Of SyntaxErrorException)(stop2.InnerException)
-            Assert.Equal(1, before)
-            Assert.Equal(grid.Rows.Fixed + 3, grid.Row)
+    Public Sub DmComment_AddsACommentToTheChosenKind_RefusesDeletingTheLastOne_AndSaves()
+        Sql("DELETE FROM MST_DM_COMMENT")
+        Sql("INSERT INTO MST_DM_COMMENT (ID, TYPE, TITLE, TEXT_HEADER, TEXT_COMMENT) VALUES (1, N'ワクチン', N'ワクチンのお知らせ', N'接種時期です', N'ご来院ください')")
+        Dim listed As String = Nothing, after As Integer
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormDmComment)(Sub(f)
+                                                Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_comment")
+                                                listed = CStr(Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_type")(1, 0)) & "|" & CStr(grid(grid.Rows.Fixed, "TITLE"))
+                                                ' The kind's only comment cannot be deleted.
+                                                grid.Row = grid.Rows.Fixed
+                                                Press(f, "btn_dm_co_delete")
+                                                Press(f, "btn_dm_co_add")
+                                                after = grid.Rows.Count - grid.Rows.Fixed
+                                                Press(f, "btn_ok")
+                                            End Sub)
+            d.On(Of ValdaVik.DialogDmCoAddEdit)(Sub(a)
+                                                    Member(Of TextBox)(a, "tbx_title").Text = "追加接種"
+                                                    Member(Of TextBox)(a, "tbx_header").Text = "2回目"
+                                                    Member(Of TextBox)(a, "tbx_comment").Text = "お待ちしております"
+                                                    Press(a, "btn_ok")
+                                                End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.Yes}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_RenrakuKokuchi1_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal({"MessageBoxForm|削除の確認|「ワクチンのお知らせ」を削除します。よろしいですか？",
+                          "MessageBoxForm|DMコメント|コメント種別ごとに1件以上のコメントが必要です。",
+                          "MessageBoxForm|保存の確認|DMコメントを保存します。よろしいですか？"}, d.Messages)
         End Using
-        Assert.Equal(0L, Count("MST_DM_COMMENT"))
+        Assert.Equal("ワクチン|ワクチンのお知らせ", listed)
+        Assert.Equal(2, after)
+        Assert.Equal({"1|ワクチン|ワクチンのお知らせ|接種時期です|ご来院ください", "2|ワクチン|追加接種|2回目|お待ちしております"},
+                     RowTexts("SELECT ID, TYPE, TITLE, TEXT_HEADER, TEXT_COMMENT FROM MST_DM_COMMENT ORDER BY ID"))
     End Sub
 
     <Fact>
