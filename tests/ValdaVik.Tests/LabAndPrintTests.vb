@@ -163,9 +163,6 @@ Public Class LabAndPrintTests
             ' Load reads the formats with their plain join.
             CallWith(format, "FormKensaFormat_Load", format, EventArgs.Empty)
             Assert.Equal(1, DirectCast(Member(Of Object)(format, "_dt"), DataTable).Rows.Count)
-            ' Shown sorts them by columns whose names are hidden text (W.ap): it stops there.
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(format, "FormKensaFormat_Shown", format, EventArgs.Empty))
-            Assert.IsType(Of ArgumentNullException)(ex.InnerException)
             ' The arrow part of the new-format button opens the choice list, which unfolds from 5 px on its timer.
             Dim button = Member(Of Button)(format, "ddbtn_new_format")
             CallWith(format, "btn_new_format_MouseClick", button, New MouseEventArgs(MouseButtons.Left, 1, button.Width - 5, 5, 0))
@@ -179,6 +176,45 @@ Public Class LabAndPrintTests
             Assert.Equal(2, list.Controls.OfType(Of Label)().Count(Function(l) l.Height = 20))
             list.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub KensaFormat_ListsFormatsAndItems_RefusesSavingWithNoneUsed_ThenSaves()
+        Sql("DELETE FROM MST_BLOOD_EXAM_NAME; DELETE FROM MST_BLOOD_EXAM_ITEM; DELETE FROM MST_BLOOD_EXAM_FORMAT")
+        Sql("INSERT INTO MST_BLOOD_EXAM_NAME (KENSA_KEY, CRC_KEY, KENSA_NAME) VALUES (1, 11, N'血液一般'), (2, 12, N'尿検査')")
+        Sql("INSERT INTO MST_BLOOD_EXAM_ITEM (ITEM_KEY, KENSA_KEY) VALUES (1, 1), (2, 2)")
+        Sql("INSERT INTO MST_BLOOD_EXAM_FORMAT (CRC_KEY, ITEM_KEY, INTERNAL_FORMAT_NUM, ROW_NUM_IN_FORMAT, ROW_NUM_IN_LOCAL_FORMAT, KENSA_TXT_DATA_NAME, DSP_DIGIT, MAX_DIGIT, DISPLAY_ORDER, NORMAL_MIN_VAL, NORMAL_MAX_VAL) VALUES " &
+            "(11, 1, 1, 1, 1, 'WBC', '1', '3', 1, 0, '10'), (12, 2, 2, 1, 1, 'PH', '1', '2', 1, 5, '8')")
+        Dim listed As String = Nothing, items As String = Nothing, messages As Integer
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormBloodExamTypical)(Sub(f)
+                                                        Press(f, "btn_format")
+                                                        Press(f, "btn_close")
+                                                    End Sub)
+            d.On(Of ValdaVik.FormKensaFormat)(Sub(f)
+                                                   Dim formats = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_format")
+                                                   Dim lines = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_format_items")
+                                                   listed = String.Join("|", Enumerable.Range(formats.Rows.Fixed, formats.Rows.Count - formats.Rows.Fixed).Select(Function(r) CStr(formats(r, "LOCAL_FORMAT_NAME"))))
+                                                   formats.Row = formats.Rows.Fixed + 1
+                                                   items = CStr(lines(lines.Rows.Fixed, "KENSA_TXT_DATA_NAME"))
+                                                   ' No format is marked as used: the save is refused.
+                                                   Press(f, "btn_ok")
+                                                   messages = d.Messages.Count
+                                                   formats(formats.Rows.Fixed, "IS_LOCAL_FORMAT") = True
+                                                   Press(f, "btn_ok")
+                                               End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.Yes}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_KenshaKekka1_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal(2, d.Messages.Count)
+        End Using
+        Assert.Equal("血液一般|尿検査", listed)
+        Assert.Equal("PH", items)
+        Assert.Equal(1, messages)
+        Assert.Equal({"11|1|0|10", "12|1|5|8"}, RowTexts("SELECT CRC_KEY, ROW_NUM_IN_FORMAT, NORMAL_MIN_VAL, NORMAL_MAX_VAL FROM MST_BLOOD_EXAM_FORMAT ORDER BY CRC_KEY"))
+        Assert.Equal({"11|血液一般|1|1", "12|尿検査|0|2"}, RowTexts("SELECT CRC_KEY, LOCAL_FORMAT_NAME, IS_LOCAL_FORMAT, DSP_SEQ FROM MST_BLOOD_EXAM_NAME ORDER BY CRC_KEY"))
     End Sub
 
     <Fact>
