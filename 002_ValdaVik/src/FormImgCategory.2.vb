@@ -138,8 +138,8 @@ Partial Public Class FormImgCategory
     Private Sub Cancel(ByVal sender As Object, ByVal e As EventArgs) Handles btn_cancel.Click
         EraseNotice()
 
-        ' If no add or edit was done, the dialog closes without asking.
-        If Not aln_f_change_data Then
+        ' If no add, edit or delete was done (on the categories or their groups), the dialog closes without asking.
+        If Not aln_f_change_data AndAlso Not data_changed Then
             'フォームにCancelを返却
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
             Exit Sub

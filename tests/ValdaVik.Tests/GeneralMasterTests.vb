@@ -201,14 +201,48 @@ Public Class GeneralMasterTests
     End Sub
 
     <Fact>
-    Public Sub ImgCategory_StopsAtItsFirstMaster()
-        Dim shown As Boolean
-        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormImgCategory)("btn_Etc2_Click", "btn_cancel", shown)
-        ' The category tables' columns are named only by hidden text, so the stand-in has no such table.
-        Assert.True(shown)
-        Dim ex = ScreenDriver.Cause(errors.Single())
-        Assert.Contains("MST_IMG_CATEGORY", ex.Message)
-        Assert.Contains("FormImgCategory.get_data", ex.StackTrace)
+    Public Sub ImgCategory_AddsALargeGroupAfterRefusingATakenName_SaveStopsAtItsHiddenSql()
+        Sql("DELETE FROM MST_IMG_CATEGORY; DELETE FROM MST_IMG_LARGE_GRP; DELETE FROM MST_IMG_SMALL_GRP; DELETE FROM MST_IMG_OTHER_GRP")
+        Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1), (2, N'エコー', 2)")
+        Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0), (2, 2, N'腹部', 1, 0)")
+        Dim listed As String = Nothing, larges As String = Nothing, stopped As Exception = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormImgCategory)(Sub(f)
+                                                   Dim categories = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_category")
+                                                   Dim large = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_large_grp")
+                                                   listed = String.Join("|", Enumerable.Range(categories.Rows.Fixed, categories.Rows.Count - categories.Rows.Fixed).Select(Function(r) CStr(categories(r, "grp_name"))))
+                                                   categories.Row = categories.Rows.Fixed
+                                                   ' The new large group gets its first small group, whose grid reads its code column
+                                                   ' by a hidden name (W.ap): its SelChange stops there.
+                                                   stopped = ScreenDriver.Cause(Assert.ThrowsAny(Of Exception)(Sub() Press(f, "btn_large_grp_add")))
+                                                   larges = String.Join("|", Enumerable.Range(large.Rows.Fixed, large.Rows.Count - large.Rows.Fixed).Select(Function(r) CStr(large(r, "img_large_grp"))))
+                                                   Press(f, "btn_ok")
+                                                   Press(f, "btn_cancel")
+                                               End Sub)
+            d.On(Of ValdaVik.DialogImgLargeGrpAddEdit)(Sub(a)
+                                                            ' The first name is taken in this category: the dialog refuses it and stays open.
+                                                            Box(Of TextBox)(a, "tbx_large_grp").Text = "胸部"
+                                                            Press(a, "btn_ok")
+                                                            Box(Of TextBox)(a, "tbx_large_grp").Text = "四肢"
+                                                            Press(a, "btn_ok")
+                                                        End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.Yes, DialogResult.OK}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_Etc2_Click")
+            Assert.Empty(d.Errors)
+            ' The save's statements are hidden text (W.ap): the stand-in refuses what is left, the save
+            ' shows that error and rolls back, and the screen is left with Cancel (the add stopped before it
+            ' marked the change, so Cancel does not ask).
+            Assert.Equal(3, d.Messages.Count)
+            Assert.Equal("MessageBoxForm|登録エラー|「胸部」は既に登録されています。", d.Messages(0))
+            Assert.Equal("MessageBoxForm|画像カテゴリ設定|画像カテゴリを保存します。よろしいですか？", d.Messages(1))
+        End Using
+        Assert.Equal("レントゲン|エコー", listed)
+        Assert.Equal("胸部|四肢", larges)
+        Assert.IsType(Of InvalidCastException)(stopped)
+        Assert.Contains("c1fg_small_grp_SelChange", stopped.StackTrace)
+        Assert.Equal({"1|1|胸部", "2|2|腹部"}, RowTexts("SELECT img_large_grp_id, img_category_id, img_large_grp FROM MST_IMG_LARGE_GRP ORDER BY img_large_grp_id"))
     End Sub
 
     <Fact>
