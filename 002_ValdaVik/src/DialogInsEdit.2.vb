@@ -4,7 +4,7 @@ Partial Public Class DialogInsEdit
     Private NotInheritable Class CMN
         Friend Shared ReadOnly Property browser As String
             Get
-                Return CStr(Global.W.ap.browser())
+                Return "C:\Program Files\Internet Explorer\iexplore.exe"
             End Get
         End Property
     End Class

@@ -8,7 +8,7 @@ Partial Class DialogKensaAgeType
 
     Private Const SQL_UPDATE As String = "UPDATE "
 
-    ' 文字列リソース (W.ap)
-    Private Shared ReadOnly DEFAULT_UPDATE_WHERE As String = CStr(Global.W.ap.DEFAULT_UPDATE_WHERE)
+    ' 更新の条件 (表は1行)
+    Private Shared ReadOnly DEFAULT_UPDATE_WHERE As String = "WHERE 1 = 1"
 
 End Class

@@ -5,18 +5,18 @@ Partial Class DialogKensaItemSelect
     Private Const LIKE1 As String = " LIKE '"
     Private Const LIKE2 As String = "'"
 
-    ' 文字列リソース (W.ap)
-    Private Shared ReadOnly KENSA_CODE As String = CStr(Global.W.ap.KENSA_CODE)
-    Private Shared ReadOnly K_CATEGORY As String = CStr(Global.W.ap.K_CATEGORY)
-    Private Shared ReadOnly K_KANA_NAME As String = CStr(Global.W.ap.K_KANA_NAME)
-    Private Shared ReadOnly K_KANA_NAME_SEARCH As String = CStr(Global.W.ap.K_KANA_NAME_SEARCH)
-    Private Shared ReadOnly K_NAME As String = CStr(Global.W.ap.K_NAME)
-    Private Shared ReadOnly K_UNIT As String = CStr(Global.W.ap.K_UNIT)
-    Private Shared ReadOnly T_OTHER As String = CStr(Global.W.ap.T_OTHER)
-    Private Shared ReadOnly T_PRESSURE_L As String = CStr(Global.W.ap.T_PRESSURE_L)
-    Private Shared ReadOnly T_PRESSURE_R As String = CStr(Global.W.ap.T_PRESSURE_R)
-    Private Shared ReadOnly T_PULSE_L As String = CStr(Global.W.ap.T_PULSE_L)
-    Private Shared ReadOnly T_PULSE_R As String = CStr(Global.W.ap.T_PULSE_R)
-    Private Shared ReadOnly T_SIGNAL As String = CStr(Global.W.ap.T_SIGNAL)
+    ' 列名と絞り込み条件
+    Private Shared ReadOnly KENSA_CODE As String = "kensa_code"
+    Private Shared ReadOnly K_CATEGORY As String = "category"
+    Private Shared ReadOnly K_KANA_NAME As String = "kana_name"
+    Private Shared ReadOnly K_KANA_NAME_SEARCH As String = "kensa_code = "
+    Private Shared ReadOnly K_NAME As String = "name"
+    Private Shared ReadOnly K_UNIT As String = "unit"
+    Private Shared ReadOnly T_OTHER As String = "category = 'その他'"
+    Private Shared ReadOnly T_PRESSURE_L As String = "category = '血圧（左）'"
+    Private Shared ReadOnly T_PRESSURE_R As String = "category = '血圧（右）'"
+    Private Shared ReadOnly T_PULSE_L As String = "category = '脈拍（左）'"
+    Private Shared ReadOnly T_PULSE_R As String = "category = '脈拍（右）'"
+    Private Shared ReadOnly T_SIGNAL As String = "category = '心電図'"
 
 End Class

@@ -6,10 +6,10 @@ Partial Class DialogKensaUser
         End Get
     End Property
 
-    ' 文字列リソース (W.ap)
-    Private Shared ReadOnly ATTENTION_CMN_TOUROKU As String = CStr(Global.W.ap.ATTENTION_CMN_TOUROKU)
-    Private Shared ReadOnly COLMUN_KIND2_NAME1 As String = CStr(Global.W.ap.COLMUN_KIND2_NAME1)
-    Private Shared ReadOnly TITLE_CMN_CONFIRM As String = CStr(Global.W.ap.TITLE_CMN_CONFIRM)
+    ' 文字列と列名
+    Private Shared ReadOnly ATTENTION_CMN_TOUROKU As String = "登録します。よろしいですか？"
+    Private Shared ReadOnly COLMUN_KIND2_NAME1 As String = "KIND_NAME"
+    Private Shared ReadOnly TITLE_CMN_CONFIRM As String = "確認"
 
     ''' <summary>
     ''' 名前の入力を MaxLength (Shift_JIS のバイト数) までにする

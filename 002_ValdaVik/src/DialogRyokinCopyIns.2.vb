@@ -16,7 +16,7 @@ Partial Public Class DialogRyokinCopyIns
             If boxes(i).Checked Then categories.Add(i + 1)
         Next
         If categories.Count = 0 Then
-            MessageBox.Show(W.ap.CopyIns_NoCategory, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("コピーするカテゴリを選択してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 

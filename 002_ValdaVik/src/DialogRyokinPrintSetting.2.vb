@@ -1,10 +1,10 @@
-' DialogRyokinPrintSetting: its filter holder Num (hidden table W.ap)
+' DialogRyokinPrintSetting: its filter holder Num
 
 Partial Class DialogRyokinPrintSetting
     Private NotInheritable Class Num
         Friend Shared ReadOnly Property right_str As String
             Get
-                Return Global.W.ap.right_str
+                Return "TYPE_ID = "
             End Get
         End Property
     End Class

@@ -1,4 +1,4 @@
-' DialogSpecDiagList: column names of the diagnosis category/name tables (as DialogSpecDiagNameAddEdit names them) and messages (hidden table W.ap)
+' DialogSpecDiagList: column names of the diagnosis category/name tables (as DialogSpecDiagNameAddEdit names them) and messages
 
 Partial Class DialogSpecDiagList
     Private Shared ReadOnly Property FROM_WHERE_CLAUSE_ALL As String
@@ -53,69 +53,69 @@ Partial Class DialogSpecDiagList
     Private NotInheritable Class SSTR
         Friend Shared ReadOnly Property msg_cnl_quest As String
             Get
-                Return Global.W.ap.msg_cnl_quest
+                Return "変更内容が保存されていません。閉じてもよろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_category_norow As String
             Get
-                Return Global.W.ap.msg_del_category_norow
+                Return "削除する分類を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_category_onlyRow As String
             Get
-                Return Global.W.ap.msg_del_category_onlyRow
+                Return "分類が1件しかないため削除できません。"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_category_quest01 As String
             Get
-                Return Global.W.ap.msg_del_category_quest01
+                Return "分類「"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_category_quest02 As String
             Get
-                Return Global.W.ap.msg_del_category_quest02
+                Return "」とその診断名を削除します。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_name_norow As String
             Get
-                Return Global.W.ap.msg_del_name_norow
+                Return "削除する診断名を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_name_quest01 As String
             Get
-                Return Global.W.ap.msg_del_name_quest01
+                Return "診断名「"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_del_name_quest02 As String
             Get
-                Return Global.W.ap.msg_del_name_quest02
+                Return "」を削除します。よろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_upd_category_norow As String
             Get
-                Return Global.W.ap.msg_upd_category_norow
+                Return "編集する分類を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_upd_name_norow As String
             Get
-                Return Global.W.ap.msg_upd_name_norow
+                Return "編集する診断名を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property msg_upd_quest As String
             Get
-                Return Global.W.ap.msg_upd_quest
+                Return "診断名を保存します。よろしいですか？"
             End Get
         End Property
     End Class
     Private NotInheritable Class SCPT
         Friend Shared ReadOnly Property Notification As String
             Get
-                Return Global.W.ap.Notification
+                Return "お知らせ"
             End Get
         End Property
         Friend Shared ReadOnly Property comfirm As String
             Get
-                Return Global.W.ap.comfirm
+                Return "確認"
             End Get
         End Property
     End Class

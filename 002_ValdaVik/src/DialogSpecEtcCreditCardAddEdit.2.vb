@@ -1,34 +1,34 @@
-' DialogSpecEtcCreditCardAddEdit: captions (hidden table W.ap) and MST_CREDITCARD column names
+' DialogSpecEtcCreditCardAddEdit: captions and MST_CREDITCARD column names
 
 Partial Class DialogSpecEtcCreditCardAddEdit
     Private Shared ReadOnly Property MSG_TITLE_REGIST As String
         Get
-            Return Global.W.ap.MSG_TITLE_REGIST
+            Return "クレジットカードの登録"
         End Get
     End Property
     Private Shared ReadOnly Property BTN_NAME_REGIST As String
         Get
-            Return Global.W.ap.BTN_NAME_REGIST
+            Return "登録"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_TITLE_EDIT As String
         Get
-            Return Global.W.ap.MSG_TITLE_EDIT
+            Return "クレジットカードの編集"
         End Get
     End Property
     Private Shared ReadOnly Property BTN_NAME_EDIT As String
         Get
-            Return Global.W.ap.BTN_NAME_EDIT
+            Return "変更"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_REGIST_INVOKE As String
         Get
-            Return Global.W.ap.MSG_REGIST_INVOKE
+            Return "登録します。よろしいですか？"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_TITLE_CONFIRM_BOX As String
         Get
-            Return Global.W.ap.MSG_TITLE_CONFIRM_BOX
+            Return "確認"
         End Get
     End Property
     Private Shared ReadOnly Property NM_Creditcard As String

@@ -1,4 +1,4 @@
-' DialogSpecEtcLog: message strings (hidden table W.ap) and the settings row key
+' DialogSpecEtcLog: message strings (hidden table W.ap) and the settings row's condition
 
 Partial Class DialogSpecEtcLog
     Private Shared ReadOnly Property Msg050n As String
@@ -13,7 +13,7 @@ Partial Class DialogSpecEtcLog
     End Property
     Private Shared ReadOnly Property pub_spec_code As String
         Get
-            Return Global.W.ap.pub_spec_code
+            Return " WHERE id = 1"
         End Get
     End Property
 End Class

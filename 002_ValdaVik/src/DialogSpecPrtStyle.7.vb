@@ -34,7 +34,7 @@ Partial Class DialogSpecPrtStyle
     ''' 下判子が押せる設定か (印刷設定の下判子欄)
     ''' </summary>
     Private Function CheckShitahanko() As Boolean
-        Dim col As String = W.ap.SHITAHANKO
+        Dim col As String = "shitahanko"
         If acg Is Nothing OrElse acg.Rows.Count = 0 OrElse col Is Nothing OrElse Not acg.Columns.Contains(col) Then
             Return False
         End If

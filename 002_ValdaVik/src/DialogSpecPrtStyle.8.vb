@@ -1,84 +1,84 @@
-' DialogSpecPrtStyle: captions, messages and MST_PRT_SETTING/MST_PRT_POS column fragments (hidden table W.ap), SQL punctuation, connection
+' DialogSpecPrtStyle: captions, messages and MST_PRT_SETTING/MST_PRT_POS column fragments, SQL punctuation, connection
 
 Partial Class DialogSpecPrtStyle
     Private Shared ReadOnly Property FORMAT_1_LEFT As String
         Get
-            Return Global.W.ap.FORMAT_1_LEFT
+            Return "前回残高"
         End Get
     End Property
     Private Shared ReadOnly Property FORMAT_1_RIGHT As String
         Get
-            Return Global.W.ap.FORMAT_1_RIGHT
+            Return "今回請求額"
         End Get
     End Property
     Private Shared ReadOnly Property FORMAT_2_LEFT As String
         Get
-            Return Global.W.ap.FORMAT_2_LEFT
+            Return "手付金"
         End Get
     End Property
     Private Shared ReadOnly Property FORMAT_2_RIGHT As String
         Get
-            Return Global.W.ap.FORMAT_2_RIGHT
+            Return "未収金"
         End Get
     End Property
     Private Shared ReadOnly Property FORMAT_6 As String
         Get
-            Return Global.W.ap.FORMAT_6
+            Return "書式の見本"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_NG_NOT_SAVE_MSG3 As String
         Get
-            Return Global.W.ap.MSG_NG_NOT_SAVE_MSG3
+            Return "下判子を押す設定では、この書式は選べません。"
         End Get
     End Property
     Private Shared ReadOnly Property TITLE_ERR As String
         Get
-            Return Global.W.ap.TITLE_ERR
+            Return "エラー"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_POSITION_SPEC_PRT As String
         Get
-            Return Global.W.ap.MSG_POSITION_SPEC_PRT
+            Return "明細書の印刷設定を保存します。よろしいですか？"
         End Get
     End Property
     Private Shared ReadOnly Property TITLE_KAKUNIN As String
         Get
-            Return Global.W.ap.TITLE_KAKUNIN
+            Return "確認"
         End Get
     End Property
     Private Shared ReadOnly Property C_TITLE As String
         Get
-            Return Global.W.ap.C_TITLE
+            Return "spec_title = '"
         End Get
     End Property
     Private Shared ReadOnly Property C_FORMAT_NUM As String
         Get
-            Return Global.W.ap.C_FORMAT_NUM
+            Return ", spec_format = "
         End Get
     End Property
     Private Shared ReadOnly Property C_MONEY_ABOUT As String
         Get
-            Return Global.W.ap.C_MONEY_ABOUT
+            Return ", spec_carryover = "
         End Get
     End Property
     Private Shared ReadOnly Property C_DEPOSIT As String
         Get
-            Return Global.W.ap.C_DEPOSIT
+            Return ", spec_deposit = '"
         End Get
     End Property
     Private Shared ReadOnly Property C_UNPAID As String
         Get
-            Return Global.W.ap.C_UNPAID
+            Return ", spec_unpaid = '"
         End Get
     End Property
     Private Shared ReadOnly Property C_A4 As String
         Get
-            Return Global.W.ap.C_A4
+            Return "spec_pos_a4 = '"
         End Get
     End Property
     Private Shared ReadOnly Property C_B5_B6 As String
         Get
-            Return Global.W.ap.C_B5_B6
+            Return ", spec_pos_b5b6 = '"
         End Get
     End Property
     Private Shared ReadOnly Property KEY_NEXT_CONTROL As String

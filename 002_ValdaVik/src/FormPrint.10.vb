@@ -13,11 +13,11 @@ Partial Public Class FormPrint
     '読込中の表示に付ける点
     Private Const M_Period As String = "."
 
-    ' 文字列リソース (W.ap)
-    Private Shared ReadOnly M_PreviewError As String = CStr(Global.W.ap.M_PreviewError)
-    Private Shared ReadOnly M_DefaultTitle As String = CStr(Global.W.ap.M_DefaultTitle)
-    Private Shared ReadOnly M_PreviewLoadMsg As String = CStr(Global.W.ap.M_PreviewLoadMsg)
-    Private Shared ReadOnly PreviewLoader As String = CStr(Global.W.ap.PreviewLoader)
+    ' 文字列
+    Private Shared ReadOnly M_PreviewError As String = "プレビューを表示できませんでした。"
+    Private Shared ReadOnly M_DefaultTitle As String = "印刷"
+    Private Shared ReadOnly M_PreviewLoadMsg As String = "プレビューを作成しています。しばらくお待ちください。"
+    Private Shared ReadOnly PreviewLoader As String = "読込中"
 #End Region
 
 #Region "初期設定"
@@ -223,7 +223,7 @@ Partial Public Class FormPrint
 
         ''' <summary>画面のタイトル</summary>
         Friend Shared Function GetText() As String
-            Return CStr(Global.W.ap.FormPrintTitle)
+            Return "印刷設定"
         End Function
 
         ''' <summary>
