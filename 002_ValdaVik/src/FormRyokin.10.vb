@@ -1,264 +1,264 @@
-' FormRyokin: captions, messages, column names and SQL fragments of its spec update (hidden table W.ap); SQL keywords
+' FormRyokin: captions, messages, column names and SQL fragments of its spec update (the Japanese-named ones are hidden text, W.ap); SQL keywords
 
 Partial Public Class FormRyokin
     Private Shared ReadOnly Property CAPTION_COMMA As String
         Get
-            Return Global.W.ap.CAPTION_COMMA
+            Return "、"
         End Get
     End Property
     Private Shared ReadOnly Property CAPTION_CONFIRM As String
         Get
-            Return Global.W.ap.CAPTION_CONFIRM
+            Return "確認"
         End Get
     End Property
     Private Shared ReadOnly Property CAPTION_DEP As String
         Get
-            Return Global.W.ap.CAPTION_DEP
+            Return "’"
         End Get
     End Property
     Private Shared ReadOnly Property CAPTION_TYPE_SET As String
         Get
-            Return Global.W.ap.CAPTION_TYPE_SET
+            Return "'"
         End Get
     End Property
     Private Shared ReadOnly Property CAPTION_TYPE_WORD As String
         Get
-            Return Global.W.ap.CAPTION_TYPE_WORD
+            Return " の "
         End Get
     End Property
     Private Shared ReadOnly Property CAPTION_UPDATE As String
         Get
-            Return Global.W.ap.CAPTION_UPDATE
+            Return "料金マスタの更新"
         End Get
     End Property
     Private Shared ReadOnly Property CATEGORY_ID_FORMAT As String
         Get
-            Return Global.W.ap.CATEGORY_ID_FORMAT
+            Return "0"
         End Get
     End Property
     Private Shared ReadOnly Property CATEGORY_KEY_METHOD As String
         Get
-            Return Global.W.ap.CATEGORY_KEY_METHOD
+            Return "Substring"
         End Get
     End Property
     Private Shared ReadOnly Property CHECK_MITEKI_NO As String
         Get
-            Return Global.W.ap.CHECK_MITEKI_NO
+            Return " ON TBL_SPEC.SPEC_NO = TBL_SPEC_DETAIL.SPEC_NO WHERE TBL_SPEC.IS_FIXED = 0"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_CATEGORY_ID As String
         Get
-            Return Global.W.ap.CLM_CATEGORY_ID
+            Return "CATEGORY_ID"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_CATEGORY_NAME As String
         Get
-            Return Global.W.ap.CLM_CATEGORY_NAME
+            Return "CATEGORY_NAME"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_CATEGORY_TANKA As String
         Get
-            Return Global.W.ap.CLM_CATEGORY_TANKA
+            Return "TANKA"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SL_USERNAME As String
         Get
-            Return Global.W.ap.CLM_SL_USERNAME
+            Return "SIYOSYO_NICKNAME"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPDTL_COLOR As String
         Get
-            Return Global.W.ap.CLM_SPDTL_COLOR
+            Return "COLOR"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPDTL_SIZE As String
         Get
-            Return Global.W.ap.CLM_SPDTL_SIZE
+            Return "SIZE"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPDTL_TANI As String
         Get
-            Return Global.W.ap.CLM_SPDTL_TANI
+            Return "TANI"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_BAIRITU As String
         Get
-            Return Global.W.ap.CLM_SPEC_BAIRITU
+            Return "BAIRITU"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_CATEGORYNO As String
         Get
-            Return Global.W.ap.CLM_SPEC_CATEGORYNO
+            Return "CATEGORY_ID"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_CHK_FILE As String
         Get
-            Return Global.W.ap.CLM_SPEC_CHK_FILE
+            Return "CHK_FILE"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_CHK_RYOKIN As String
         Get
-            Return Global.W.ap.CLM_SPEC_CHK_RYOKIN
+            Return "CHK_RYOKIN"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_CHK_SITURYO As String
         Get
-            Return Global.W.ap.CLM_SPEC_CHK_SITURYO
+            Return "CHK_SITURYO"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_CHK_TANKA As String
         Get
-            Return Global.W.ap.CLM_SPEC_CHK_TANKA
+            Return "CHK_TANKA"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_ID As String
         Get
-            Return Global.W.ap.CLM_SPEC_ID
+            Return "SPEC_ID"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_ITEM As String
         Get
-            Return Global.W.ap.CLM_SPEC_ITEM
+            Return "SPEC_ITEM"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_JG_WARIAI As String
         Get
-            Return Global.W.ap.CLM_SPEC_JG_WARIAI
+            Return "WP_WARIAI"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_JG_WARIKI As String
         Get
-            Return Global.W.ap.CLM_SPEC_JG_WARIKI
+            Return "WP_WARIKI"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_NAIYO As String
         Get
-            Return Global.W.ap.CLM_SPEC_NAIYO
+            Return "NAIYO"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_SITURYO As String
         Get
-            Return Global.W.ap.CLM_SPEC_SITURYO
+            Return "SITURYO"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_TANKA As String
         Get
-            Return Global.W.ap.CLM_SPEC_TANKA
+            Return "TANKA"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_WP_TANKA_TYU As String
         Get
-            Return Global.W.ap.CLM_SPEC_WP_TANKA_TYU
+            Return "WP_TANKA"
         End Get
     End Property
     Private Shared ReadOnly Property CLM_SPEC_ZERO As String
         Get
-            Return Global.W.ap.CLM_SPEC_ZERO
+            Return "CHK_ZERO"
         End Get
     End Property
     Private Shared ReadOnly Property FILTER_AND_SPDTL_ITEM As String
         Get
-            Return Global.W.ap.FILTER_AND_SPDTL_ITEM
+            Return " AND SPEC_ITEM_NO = "
         End Get
     End Property
     Private Shared ReadOnly Property FILTER_SPEC_ITEM As String
         Get
-            Return Global.W.ap.FILTER_SPEC_ITEM
+            Return "SPEC_ITEM = "
         End Get
     End Property
     Private Shared ReadOnly Property FILTER_SP_KEY As String
         Get
-            Return Global.W.ap.FILTER_SP_KEY
+            Return "CATEGORY_ID = "
         End Get
     End Property
     Private Shared ReadOnly Property GRID_COL_SEPARATOR As String
         Get
-            Return Global.W.ap.GRID_COL_SEPARATOR
+            Return " "
         End Get
     End Property
     Private Shared ReadOnly Property MSG_LENGTH_SUFFIX As String
         Get
-            Return Global.W.ap.MSG_LENGTH_SUFFIX
+            Return " の文字数が上限を超えています。"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_QUOTE_SUFFIX As String
         Get
-            Return Global.W.ap.MSG_QUOTE_SUFFIX
+            Return " に「'」が含まれています。「’」に置き換えて更新しますか？"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_UPDATE_CONFIRM As String
         Get
-            Return Global.W.ap.MSG_UPDATE_CONFIRM
+            Return "料金マスタを更新します。よろしいですか？"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_CATEGORY_ID As String
         Get
-            Return Global.W.ap.SET_SPEC_CATEGORY_ID
+            Return "CATEGORY_ID = "
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_CATEGORY_NAME As String
         Get
-            Return Global.W.ap.SET_SPEC_CATEGORY_NAME
+            Return ", CATEGORY_NAME = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_ITEM_NO As String
         Get
-            Return Global.W.ap.SET_SPEC_ITEM_NO
+            Return ", SPEC_ITEM_NO = "
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_NAIYO As String
         Get
-            Return Global.W.ap.SET_SPEC_NAIYO
+            Return ", NAIYO = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_SITURYO As String
         Get
-            Return Global.W.ap.SET_SPEC_SITURYO
+            Return ", SITURYO = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_TANI As String
         Get
-            Return Global.W.ap.SET_SPEC_TANI
+            Return ", TANI = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_TANKA As String
         Get
-            Return Global.W.ap.SET_SPEC_TANKA
+            Return ", TANKA = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_WARIAI As String
         Get
-            Return Global.W.ap.SET_SPEC_WARIAI
+            Return ", WP_WARIAI = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_WARIKI As String
         Get
-            Return Global.W.ap.SET_SPEC_WARIKI
+            Return ", WP_WARIKI = '"
         End Get
     End Property
     Private Shared ReadOnly Property SET_SPEC_WP_TANKA As String
         Get
-            Return Global.W.ap.SET_SPEC_WP_TANKA
+            Return ", WP_TANKA = '"
         End Get
     End Property
     Private Shared ReadOnly Property SQL_SELECT_MITEKI As String
         Get
-            Return Global.W.ap.SQL_SELECT_MITEKI
+            Return "SELECT * FROM "
         End Get
     End Property
     Private Shared ReadOnly Property SQL_WHERE_SPEC_ID As String
         Get
-            Return Global.W.ap.SQL_WHERE_SPEC_ID
+            Return " WHERE SPEC_ID = "
         End Get
     End Property
     Private Shared ReadOnly Property UNKNOWN_ITEM As String
         Get
-            Return Global.W.ap.UNKNOWN_ITEM
+            Return "（不明な項目）"
         End Get
     End Property
     Private Shared ReadOnly Property UPDATE_ERR_11 As String
         Get
-            Return Global.W.ap.UPDATE_ERR_11
+            Return "カテゴリ "
         End Get
     End Property
     Private Shared ReadOnly Property 大スペック As String
@@ -278,7 +278,7 @@ Partial Public Class FormRyokin
     End Property
     Private Shared ReadOnly Property INNER_JOIN As String
         Get
-            Return Global.W.ap.INNER_JOIN
+            Return " INNER JOIN "
         End Get
     End Property
     Private Shared ReadOnly Property SQL_UPDATE As String
