@@ -274,6 +274,27 @@ Public Class FeeMasterTests
         Assert.IsAssignableFrom(Of SqlClient.SqlException)(failure)
     End Sub
 
+    ''' <summary>Fee categories: the fee screen opened from FormMain (its Load stops at the blank SELECT)
+    ''' still offers its category button, which opens the category editor; the editor's captions are
+    ''' hidden text (W.ap), so its Load stops at the first of them and no row is written.</summary>
+    <Fact>
+    Public Sub RyokinCategory_FromTheFeeScreen_StopsAtItsHiddenCaptions()
+        Sql("DELETE FROM MST_RYOKIN_CATEGORY")
+        Dim opened As Boolean
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormRyokin)(Sub(f) Press(f, "btn_edit_category"))
+            d.On(Of DialogRyokinCategoryEdit)(Sub(a) opened = True)
+            ' Neither screen is left by its own buttons here: the time limit closes them.
+            d.RunHandler(main, "btn_RyokinUriage1_Click", 5)
+            Dim causes = d.Errors.Select(Function(e) ScreenDriver.Cause(e)).ToList()
+            Assert.IsAssignableFrom(Of SqlClient.SqlException)(causes(0))
+            Dim captions = causes.OfType(Of ArgumentNullException)().Single()
+            Assert.Contains("DialogRyokinCategoryEdit_Load", captions.StackTrace)
+        End Using
+        Assert.True(opened)
+        Assert.Equal(0L, Count("MST_RYOKIN_CATEGORY"))
+    End Sub
+
     ''' <summary>A workbook the fee file export writes opens again with the same cells. The
     ''' export button cannot be reached (the dialog's Load selects the category by a hidden column
     ''' name), so the test hands the export's own Excel writer a fee table and reads the file back.</summary>
