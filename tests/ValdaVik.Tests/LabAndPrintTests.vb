@@ -218,15 +218,25 @@ Public Class LabAndPrintTests
     End Sub
 
     <Fact>
-    Public Sub BloodEval_OpeningStopsAtItsHiddenGridLayoutKey()
-        ' FormMain's btn_blood_eval builds FormBloodEval: its designer reads the grid layout under a key that is hidden text.
-        Assert.Throws(Of ArgumentNullException)(Function() New ValdaVik.FormBloodEval)
+    Public Sub BloodEval_FromFormMain_StopsAtItsHiddenGridLayoutKey()
+        ' FormMain's button builds FormBloodEval: its designer reads the grid layout under a key that is hidden text.
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.RunHandler(main, "btn_KenshaKekka2_Click", 5)
+            Dim ex = ScreenDriver.Cause(d.Errors.Single())
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("FormBloodEval.InitializeComponent", ex.StackTrace)
+        End Using
     End Sub
 
     <Fact>
-    Public Sub BloodPrtSetting_OpeningStopsAtItsHiddenStyleNames()
+    Public Sub BloodPrtSetting_FromFormMain_StopsAtItsHiddenStyleNames()
         ' The print style choices of FormBloodPrtSetting are hidden text (My.Resources.Resource600).
-        Assert.Throws(Of ArgumentNullException)(Function() New ValdaVik.FormBloodPrtSetting)
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.RunHandler(main, "btn_KenshaKekka3_Click", 5)
+            Dim ex = ScreenDriver.Cause(d.Errors.Single())
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("FormBloodPrtSetting", ex.StackTrace)
+        End Using
     End Sub
 
     <Fact>
@@ -267,37 +277,46 @@ Public Class LabAndPrintTests
     End Sub
 
     <Fact>
-    Public Sub DmLabel_LoadStopsAtItsHiddenPositionSql()
-        Using label As New ValdaVik.FormDmLabel
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(label, "FormDmLabel_Load", label, EventArgs.Empty))
-            Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
-        End Using
+    Public Sub DmLabel_FromFormMain_LoadStopsAtItsHiddenPositionSql()
+        Dim shown As Boolean
+        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormDmLabel)("btn_RenrakuKokuchi2_Click", "btn_cancel", shown)
+        Assert.True(shown)
+        Dim ex = ScreenDriver.Cause(errors.Single())
+        Assert.IsAssignableFrom(Of SqlClient.SqlException)(ex)
+        Assert.Contains("FormDmLabel_Load", ex.StackTrace)
         Assert.Equal(0L, Count("MST_PRT_POS"))
     End Sub
 
     <Fact>
-    Public Sub DmPostCard_WarnsAndClosesWithoutItsLayoutFile()
-        Using card As New ValdaVik.FormDmPostCard, driver As New ScreenDriver(20)
+    Public Sub DmPostCard_FromFormMain_WarnsAndClosesWithoutItsLayoutFile()
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            Dim card As ValdaVik.FormDmPostCard = Nothing
+            d.On(Of ValdaVik.FormDmPostCard)(Sub(f) card = f)
             ' The layout file's name is hidden text, so Load finds no file, warns and closes.
-            CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
-            Assert.Equal(1, driver.Messages.Count)
-            Assert.Equal(0, DirectCast(Member(Of Object)(card, "m_table1"), DataTable).Rows.Count)
+            d.RunHandler(main, "btn_RenrakuKokuchi3_Click", 5)
+            Assert.Empty(d.Errors)
+            Assert.Equal(1, d.Messages.Count)
+            Assert.True(card Is Nothing OrElse Not card.Visible)
         End Using
     End Sub
 
     <Fact>
-    Public Sub Ins_AllInsurersOpenWithoutAnEditionAndTheirDialogStopsAtHiddenSql()
-        Using ins As New ValdaVik.FormIns
-            CallWith(ins, "Form_Load", ins, EventArgs.Empty)
-            ' No edition in the registry: the edition check leaves all three insurers.
-            Assert.True(Member(Of Button)(ins, "btn_anicom").Enabled)
-            Assert.True(Member(Of Button)(ins, "btn_ipet").Enabled)
-            Assert.True(Member(Of Button)(ins, "btn_pf").Enabled)
-            Using dialog As New ValdaVik.DialogIns(ValdaVik.FormIns.InsType.Anicom)
-                Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(dialog, "DialogIns_Load", dialog, EventArgs.Empty))
-                Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
-            End Using
+    Public Sub Ins_FromFormMain_AllInsurersOpenWithoutAnEditionAndTheirDialogStopsAtHiddenSql()
+        Dim enabled As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormIns)(Sub(f)
+                                           ' No edition in the registry: the edition check leaves all three insurers.
+                                           enabled = String.Join("|", {"btn_anicom", "btn_ipet", "btn_pf"}.Select(Function(n) Member(Of Button)(f, n).Enabled))
+                                           Press(f, "btn_anicom")
+                                           Press(f, "btn_close")
+                                       End Sub)
+            d.On(Of ValdaVik.DialogIns)(Sub(a) a.Close())
+            d.RunHandler(main, "btn_Etc1_Click", 10)
+            Dim ex = ScreenDriver.Cause(d.Errors.First())
+            Assert.IsAssignableFrom(Of SqlClient.SqlException)(ex)
+            Assert.Contains("DialogIns_Load", ex.StackTrace)
         End Using
+        Assert.Equal("True|True|True", enabled)
         Assert.Equal(0L, Count("MST_INS"))
     End Sub
 End Class
