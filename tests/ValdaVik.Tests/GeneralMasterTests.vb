@@ -201,11 +201,12 @@ Public Class GeneralMasterTests
     End Sub
 
     <Fact>
-    Public Sub ImgCategory_AddsALargeGroupAfterRefusingATakenName_SaveStopsAtItsHiddenSql()
+    Public Sub ImgCategory_AddsLargeAndSmallGroupsAfterRefusingATakenName_SaveStopsAtItsHiddenSql()
         Sql("DELETE FROM MST_IMG_CATEGORY; DELETE FROM MST_IMG_LARGE_GRP; DELETE FROM MST_IMG_SMALL_GRP; DELETE FROM MST_IMG_OTHER_GRP")
         Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1), (2, N'エコー', 2)")
         Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0), (2, 2, N'腹部', 1, 0)")
-        Dim listed As String = Nothing, larges As String = Nothing, stopped As Exception = Nothing
+        Dim listed As String = Nothing, larges As String = Nothing, smalls As String = Nothing
+        Dim stopped As Exception = Nothing, smallStop As Exception = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormImgCategory)(Sub(f)
                                                    Dim categories = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_category")
@@ -216,6 +217,12 @@ Public Class GeneralMasterTests
                                                    ' by a hidden name (W.ap): its SelChange stops there.
                                                    stopped = ScreenDriver.Cause(Assert.ThrowsAny(Of Exception)(Sub() Press(f, "btn_large_grp_add")))
                                                    larges = String.Join("|", Enumerable.Range(large.Rows.Fixed, large.Rows.Count - large.Rows.Fixed).Select(Function(r) CStr(large(r, "img_large_grp"))))
+                                                   ' A small group under the first large group: its dialog adds it, and the grid stops
+                                                   ' at the same hidden code column.
+                                                   large.Row = large.Rows.Fixed
+                                                   smallStop = ScreenDriver.Cause(Assert.ThrowsAny(Of Exception)(Sub() Press(f, "btn_small_grp_add")))
+                                                   Dim small = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_small_grp")
+                                                   smalls = String.Join("|", Enumerable.Range(small.Rows.Fixed, small.Rows.Count - small.Rows.Fixed).Select(Function(r) CStr(small(r, "img_small_grp"))))
                                                    Press(f, "btn_ok")
                                                    Press(f, "btn_cancel")
                                                End Sub)
@@ -224,6 +231,10 @@ Public Class GeneralMasterTests
                                                             Box(Of TextBox)(a, "tbx_large_grp").Text = "胸部"
                                                             Press(a, "btn_ok")
                                                             Box(Of TextBox)(a, "tbx_large_grp").Text = "四肢"
+                                                            Press(a, "btn_ok")
+                                                        End Sub)
+            d.On(Of ValdaVik.DialogImgSmallGrpAddEdit)(Sub(a)
+                                                            Box(Of TextBox)(a, "tbx_small_grp").Text = "肺野"
                                                             Press(a, "btn_ok")
                                                         End Sub)
             For Each answer In {DialogResult.OK, DialogResult.Yes, DialogResult.OK}
@@ -242,6 +253,8 @@ Public Class GeneralMasterTests
         Assert.Equal("胸部|四肢", larges)
         Assert.IsType(Of InvalidCastException)(stopped)
         Assert.Contains("c1fg_small_grp_SelChange", stopped.StackTrace)
+        Assert.Equal("肺野", smalls)
+        Assert.IsType(Of InvalidCastException)(smallStop)
         Assert.Equal({"1|1|胸部", "2|2|腹部"}, RowTexts("SELECT img_large_grp_id, img_category_id, img_large_grp FROM MST_IMG_LARGE_GRP ORDER BY img_large_grp_id"))
     End Sub
 
