@@ -461,8 +461,8 @@ CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
     kensa_item_name nvarchar(400) COLLATE NOCASE
 );
 
--- 料金・検査・DM・保険・画像カテゴリの画面 (FormImgCategory, DialogImg*AddEdit, FormDmComment, FormKensaFormat …) が
--- 読み書きする表と列
+-- 画像カテゴリ・DMコメント・検査フォーマット・検査項目の選択・明細書の印刷設定の画面が読み書きする表と列
+-- 画像カテゴリと大・中分類、その他 (FormImgCategory, DialogImgLargeGrpAddEdit, DialogImgSmallGrpAddEdit)
 CREATE TABLE MST_IMG_CATEGORY (
     img_category_id int,
     img_category nvarchar(50) COLLATE NOCASE,
@@ -494,11 +494,13 @@ CREATE TABLE MST_IMG_OTHER_GRP (
     delete_flag int DEFAULT 0
 );
 
+-- DMコメントの種別・タイトル・見出し・本文 (FormDmComment, DialogDmCoAddEdit)
 ALTER TABLE MST_DM_COMMENT ADD TYPE nvarchar(20) COLLATE NOCASE;
 ALTER TABLE MST_DM_COMMENT ADD TITLE nvarchar(100) COLLATE NOCASE;
 ALTER TABLE MST_DM_COMMENT ADD TEXT_HEADER nvarchar(400) COLLATE NOCASE;
 ALTER TABLE MST_DM_COMMENT ADD TEXT_COMMENT nvarchar(2000) COLLATE NOCASE;
 
+-- 検査フォーマットの行と、検査名マスタのフォーマット名・表示 (FormKensaFormat)
 ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD ROW_NUM_IN_FORMAT int;
 ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD ROW_NUM_IN_LOCAL_FORMAT int;
 ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD IS_LOCAL_FORMAT int DEFAULT 0;
@@ -514,11 +516,13 @@ ALTER TABLE MST_BLOOD_EXAM_NAME ADD IS_LOCAL_FORMAT int DEFAULT 0;
 ALTER TABLE MST_BLOOD_EXAM_NAME ADD DSP_SEQ int;
 ALTER TABLE MST_BLOOD_EXAM_NAME ADD PCK6_BLD_EXAM_NAME nvarchar(40) COLLATE NOCASE;
 
+-- 検査項目マスタのコード・名称・単位・分類 (DialogKensaItemSelect)
 ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD kensa_code int;
 ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD name nvarchar(100) COLLATE NOCASE;
 ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD unit nvarchar(20) COLLATE NOCASE;
 ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD category nvarchar(20) COLLATE NOCASE;
 
+-- 明細書の印刷様式と印字位置 (DialogSpecPrtStyle)
 ALTER TABLE MST_PRT_SETTING ADD spec_title nvarchar(50) COLLATE NOCASE;
 ALTER TABLE MST_PRT_SETTING ADD spec_format int;
 ALTER TABLE MST_PRT_SETTING ADD spec_carryover bit;
