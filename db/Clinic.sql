@@ -494,3 +494,72 @@ CREATE TABLE MST_PVNT_HEALTH_CENTER (
     hc_seq int,
     hc_ryaku nvarchar(20) COLLATE NOCASE
 );
+-- 画像カテゴリ・DMコメント・検査フォーマット・検査項目の選択・明細書の印刷設定の画面が読み書きする表と列
+-- 画像カテゴリと大・中分類、その他 (FormImgCategory, DialogImgLargeGrpAddEdit, DialogImgSmallGrpAddEdit)
+CREATE TABLE MST_IMG_CATEGORY (
+    img_category_id int,
+    img_category nvarchar(50) COLLATE NOCASE,
+    disp_order int,
+    delete_flag int DEFAULT 0
+);
+
+CREATE TABLE MST_IMG_LARGE_GRP (
+    img_large_grp_id int,
+    img_category_id int,
+    img_large_grp nvarchar(50) COLLATE NOCASE,
+    disp_order int,
+    delete_flag int DEFAULT 0
+);
+
+CREATE TABLE MST_IMG_SMALL_GRP (
+    img_small_grp_id int,
+    img_large_grp_id int,
+    img_small_grp nvarchar(50) COLLATE NOCASE,
+    disp_order int,
+    delete_flag int DEFAULT 0
+);
+
+CREATE TABLE MST_IMG_OTHER_GRP (
+    img_other_grp_id int,
+    img_small_grp_id int,
+    img_other_grp nvarchar(50) COLLATE NOCASE,
+    disp_order int,
+    delete_flag int DEFAULT 0
+);
+
+-- DMコメントの種別・タイトル・見出し・本文 (FormDmComment, DialogDmCoAddEdit)
+ALTER TABLE MST_DM_COMMENT ADD TYPE nvarchar(20) COLLATE NOCASE;
+ALTER TABLE MST_DM_COMMENT ADD TITLE nvarchar(100) COLLATE NOCASE;
+ALTER TABLE MST_DM_COMMENT ADD TEXT_HEADER nvarchar(400) COLLATE NOCASE;
+ALTER TABLE MST_DM_COMMENT ADD TEXT_COMMENT nvarchar(2000) COLLATE NOCASE;
+
+-- 検査フォーマットの行と、検査名マスタのフォーマット名・表示 (FormKensaFormat)
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD ROW_NUM_IN_FORMAT int;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD ROW_NUM_IN_LOCAL_FORMAT int;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD IS_LOCAL_FORMAT int DEFAULT 0;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD LOCAL_FORMAT_NAME nvarchar(40) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD KENSA_TXT_DATA_NAME nvarchar(40) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD DSP_DIGIT nvarchar(2) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD MAX_DIGIT nvarchar(2) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD DISPLAY_ORDER int;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD NORMAL_MIN_VAL int;
+ALTER TABLE MST_BLOOD_EXAM_FORMAT ADD NORMAL_MAX_VAL nvarchar(20) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_NAME ADD LOCAL_FORMAT_NAME nvarchar(40) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_NAME ADD IS_LOCAL_FORMAT int DEFAULT 0;
+ALTER TABLE MST_BLOOD_EXAM_NAME ADD DSP_SEQ int;
+ALTER TABLE MST_BLOOD_EXAM_NAME ADD PCK6_BLD_EXAM_NAME nvarchar(40) COLLATE NOCASE;
+
+-- 検査項目マスタのコード・名称・単位・分類 (DialogKensaItemSelect)
+ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD kensa_code int;
+ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD name nvarchar(100) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD unit nvarchar(20) COLLATE NOCASE;
+ALTER TABLE MST_BLOOD_EXAM_ITEM_MASTER ADD category nvarchar(20) COLLATE NOCASE;
+
+-- 明細書の印刷様式と印字位置 (DialogSpecPrtStyle)
+ALTER TABLE MST_PRT_SETTING ADD spec_title nvarchar(50) COLLATE NOCASE;
+ALTER TABLE MST_PRT_SETTING ADD spec_format int;
+ALTER TABLE MST_PRT_SETTING ADD spec_carryover bit;
+ALTER TABLE MST_PRT_SETTING ADD spec_deposit nvarchar(20) COLLATE NOCASE;
+ALTER TABLE MST_PRT_SETTING ADD spec_unpaid nvarchar(20) COLLATE NOCASE;
+ALTER TABLE MST_PRT_POS ADD spec_pos_a4 nvarchar(20) COLLATE NOCASE;
+ALTER TABLE MST_PRT_POS ADD spec_pos_b5b6 nvarchar(20) COLLATE NOCASE;

@@ -163,9 +163,6 @@ Public Class LabAndPrintTests
             ' Load reads the formats with their plain join.
             CallWith(format, "FormKensaFormat_Load", format, EventArgs.Empty)
             Assert.Equal(1, DirectCast(Member(Of Object)(format, "_dt"), DataTable).Rows.Count)
-            ' Shown sorts them by columns whose names are hidden text (W.ap): it stops there.
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(format, "FormKensaFormat_Shown", format, EventArgs.Empty))
-            Assert.IsType(Of ArgumentNullException)(ex.InnerException)
             ' The arrow part of the new-format button opens the choice list, which unfolds from 5 px on its timer.
             Dim button = Member(Of Button)(format, "ddbtn_new_format")
             CallWith(format, "btn_new_format_MouseClick", button, New MouseEventArgs(MouseButtons.Left, 1, button.Width - 5, 5, 0))
@@ -182,72 +179,144 @@ Public Class LabAndPrintTests
     End Sub
 
     <Fact>
-    Public Sub BloodEval_OpeningStopsAtItsHiddenGridLayoutKey()
-        ' FormMain's btn_blood_eval builds FormBloodEval: its designer reads the grid layout under a key that is hidden text.
-        Assert.Throws(Of ArgumentNullException)(Function() New ValdaVik.FormBloodEval)
+    Public Sub KensaFormat_ListsFormatsAndItems_RefusesSavingWithNoneUsed_ThenSaves()
+        Sql("DELETE FROM MST_BLOOD_EXAM_NAME; DELETE FROM MST_BLOOD_EXAM_ITEM; DELETE FROM MST_BLOOD_EXAM_FORMAT")
+        Sql("INSERT INTO MST_BLOOD_EXAM_NAME (KENSA_KEY, CRC_KEY, KENSA_NAME) VALUES (1, 11, N'血液一般'), (2, 12, N'尿検査')")
+        Sql("INSERT INTO MST_BLOOD_EXAM_ITEM (ITEM_KEY, KENSA_KEY) VALUES (1, 1), (2, 2)")
+        Sql("INSERT INTO MST_BLOOD_EXAM_FORMAT (CRC_KEY, ITEM_KEY, INTERNAL_FORMAT_NUM, ROW_NUM_IN_FORMAT, ROW_NUM_IN_LOCAL_FORMAT, KENSA_TXT_DATA_NAME, DSP_DIGIT, MAX_DIGIT, DISPLAY_ORDER, NORMAL_MIN_VAL, NORMAL_MAX_VAL) VALUES " &
+            "(11, 1, 1, 1, 1, 'WBC', '1', '3', 1, 0, '10'), (12, 2, 2, 1, 1, 'PH', '1', '2', 1, 5, '8')")
+        Dim listed As String = Nothing, items As String = Nothing, messages As Integer
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormBloodExamTypical)(Sub(f)
+                                                        Press(f, "btn_format")
+                                                        Press(f, "btn_close")
+                                                    End Sub)
+            d.On(Of ValdaVik.FormKensaFormat)(Sub(f)
+                                                   Dim formats = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_format")
+                                                   Dim lines = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_format_items")
+                                                   listed = String.Join("|", Enumerable.Range(formats.Rows.Fixed, formats.Rows.Count - formats.Rows.Fixed).Select(Function(r) CStr(formats(r, "LOCAL_FORMAT_NAME"))))
+                                                   formats.Row = formats.Rows.Fixed + 1
+                                                   items = CStr(lines(lines.Rows.Fixed, "KENSA_TXT_DATA_NAME"))
+                                                   ' No format is marked as used: the save is refused.
+                                                   Press(f, "btn_ok")
+                                                   messages = d.Messages.Count
+                                                   formats(formats.Rows.Fixed, "IS_LOCAL_FORMAT") = True
+                                                   Press(f, "btn_ok")
+                                               End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.Yes}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_KenshaKekka1_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal(2, d.Messages.Count)
+        End Using
+        Assert.Equal("血液一般|尿検査", listed)
+        Assert.Equal("PH", items)
+        Assert.Equal(1, messages)
+        Assert.Equal({"11|1|0|10", "12|1|5|8"}, RowTexts("SELECT CRC_KEY, ROW_NUM_IN_FORMAT, NORMAL_MIN_VAL, NORMAL_MAX_VAL FROM MST_BLOOD_EXAM_FORMAT ORDER BY CRC_KEY"))
+        Assert.Equal({"11|血液一般|1|1", "12|尿検査|0|2"}, RowTexts("SELECT CRC_KEY, LOCAL_FORMAT_NAME, IS_LOCAL_FORMAT, DSP_SEQ FROM MST_BLOOD_EXAM_NAME ORDER BY CRC_KEY"))
     End Sub
 
     <Fact>
-    Public Sub BloodPrtSetting_OpeningStopsAtItsHiddenStyleNames()
+    Public Sub BloodEval_FromFormMain_StopsAtItsHiddenGridLayoutKey()
+        ' FormMain's button builds FormBloodEval: its designer reads the grid layout under a key that is hidden text.
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.RunHandler(main, "btn_KenshaKekka2_Click", 5)
+            Dim ex = ScreenDriver.Cause(d.Errors.Single())
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("FormBloodEval.InitializeComponent", ex.StackTrace)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BloodPrtSetting_FromFormMain_StopsAtItsHiddenStyleNames()
         ' The print style choices of FormBloodPrtSetting are hidden text (My.Resources.Resource600).
-        Assert.Throws(Of ArgumentNullException)(Function() New ValdaVik.FormBloodPrtSetting)
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.RunHandler(main, "btn_KenshaKekka3_Click", 5)
+            Dim ex = ScreenDriver.Cause(d.Errors.Single())
+            Assert.IsType(Of ArgumentNullException)(ex)
+            Assert.Contains("FormBloodPrtSetting", ex.StackTrace)
+        End Using
     End Sub
 
     <Fact>
-    Public Sub DmComment_TypeGridShowsItsRowsAndAnswersAClick()
-        Using comment As New ValdaVik.FormDmComment
-            comment.CreateControl()
-            ' Load reads MST_DM_COMMENT and puts the six comment kinds in the left grid; selecting the first
-            ' raises SelChange, whose comment filter is hidden text (W.ap): the handler stops there.
-            Dim stop1 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(comment, "FormDmComment_Load", comment, EventArgs.Empty))
-            Assert.IsType(Of SyntaxErrorException)(stop1.InnerException)
-            Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(comment, "c1fg_type")
-            Assert.Equal(grid.Rows.Fixed + 6, grid.Rows.Count)
-            ' A click on the fourth kind selects it through the grid's own events.
-            Dim before As Integer = 0
-            AddHandler grid.BeforeSelChange, Sub(s, e) before += 1
-            Dim rc = grid.GetCellRect(grid.Rows.Fixed + 3, grid.Cols.Count - 1)
-            Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Flags)
-            Dim stop2 = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() onMouseDown.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, rc.X + 2, rc.Y + 2, 0)}))
-            Assert.IsType(Of SyntaxErrorException)(stop2.InnerException)
-            Assert.Equal(1, before)
-            Assert.Equal(grid.Rows.Fixed + 3, grid.Row)
+    Public Sub DmComment_AddsACommentToTheChosenKind_RefusesDeletingTheLastOne_AndSaves()
+        Sql("DELETE FROM MST_DM_COMMENT")
+        Sql("INSERT INTO MST_DM_COMMENT (ID, TYPE, TITLE, TEXT_HEADER, TEXT_COMMENT) VALUES (1, N'ワクチン', N'ワクチンのお知らせ', N'接種時期です', N'ご来院ください')")
+        Dim listed As String = Nothing, after As Integer
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormDmComment)(Sub(f)
+                                                Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_comment")
+                                                listed = CStr(Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_type")(1, 0)) & "|" & CStr(grid(grid.Rows.Fixed, "TITLE"))
+                                                ' The kind's only comment cannot be deleted.
+                                                grid.Row = grid.Rows.Fixed
+                                                Press(f, "btn_dm_co_delete")
+                                                Press(f, "btn_dm_co_add")
+                                                after = grid.Rows.Count - grid.Rows.Fixed
+                                                Press(f, "btn_ok")
+                                            End Sub)
+            d.On(Of ValdaVik.DialogDmCoAddEdit)(Sub(a)
+                                                    Member(Of TextBox)(a, "tbx_title").Text = "追加接種"
+                                                    Member(Of TextBox)(a, "tbx_header").Text = "2回目"
+                                                    Member(Of TextBox)(a, "tbx_comment").Text = "お待ちしております"
+                                                    Press(a, "btn_ok")
+                                                End Sub)
+            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.Yes}
+                d.Answers.Enqueue(answer)
+            Next
+            d.RunHandler(main, "btn_RenrakuKokuchi1_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal({"MessageBoxForm|削除の確認|「ワクチンのお知らせ」を削除します。よろしいですか？",
+                          "MessageBoxForm|DMコメント|コメント種別ごとに1件以上のコメントが必要です。",
+                          "MessageBoxForm|保存の確認|DMコメントを保存します。よろしいですか？"}, d.Messages)
         End Using
-        Assert.Equal(0L, Count("MST_DM_COMMENT"))
+        Assert.Equal("ワクチン|ワクチンのお知らせ", listed)
+        Assert.Equal(2, after)
+        Assert.Equal({"1|ワクチン|ワクチンのお知らせ|接種時期です|ご来院ください", "2|ワクチン|追加接種|2回目|お待ちしております"},
+                     RowTexts("SELECT ID, TYPE, TITLE, TEXT_HEADER, TEXT_COMMENT FROM MST_DM_COMMENT ORDER BY ID"))
     End Sub
 
     <Fact>
-    Public Sub DmLabel_LoadStopsAtItsHiddenPositionSql()
-        Using label As New ValdaVik.FormDmLabel
-            Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(label, "FormDmLabel_Load", label, EventArgs.Empty))
-            Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
-        End Using
+    Public Sub DmLabel_FromFormMain_LoadStopsAtItsHiddenPositionSql()
+        Dim shown As Boolean
+        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormDmLabel)("btn_RenrakuKokuchi2_Click", "btn_cancel", shown)
+        Assert.True(shown)
+        Dim ex = ScreenDriver.Cause(errors.Single())
+        Assert.IsAssignableFrom(Of SqlClient.SqlException)(ex)
+        Assert.Contains("FormDmLabel_Load", ex.StackTrace)
         Assert.Equal(0L, Count("MST_PRT_POS"))
     End Sub
 
     <Fact>
-    Public Sub DmPostCard_WarnsAndClosesWithoutItsLayoutFile()
-        Using card As New ValdaVik.FormDmPostCard, driver As New ScreenDriver(20)
+    Public Sub DmPostCard_FromFormMain_WarnsAndClosesWithoutItsLayoutFile()
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            Dim card As ValdaVik.FormDmPostCard = Nothing
+            d.On(Of ValdaVik.FormDmPostCard)(Sub(f) card = f)
             ' The layout file's name is hidden text, so Load finds no file, warns and closes.
-            CallWith(card, "FormDmPostCard_Load", card, EventArgs.Empty)
-            Assert.Equal(1, driver.Messages.Count)
-            Assert.Equal(0, DirectCast(Member(Of Object)(card, "m_table1"), DataTable).Rows.Count)
+            d.RunHandler(main, "btn_RenrakuKokuchi3_Click", 5)
+            Assert.Empty(d.Errors)
+            Assert.Equal(1, d.Messages.Count)
+            Assert.True(card Is Nothing OrElse Not card.Visible)
         End Using
     End Sub
 
     <Fact>
-    Public Sub Ins_AllInsurersOpenWithoutAnEditionAndTheirDialogStopsAtHiddenSql()
-        Using ins As New ValdaVik.FormIns
-            CallWith(ins, "Form_Load", ins, EventArgs.Empty)
-            ' No edition in the registry: the edition check leaves all three insurers.
-            Assert.True(Member(Of Button)(ins, "btn_anicom").Enabled)
-            Assert.True(Member(Of Button)(ins, "btn_ipet").Enabled)
-            Assert.True(Member(Of Button)(ins, "btn_pf").Enabled)
-            Using dialog As New ValdaVik.DialogIns(ValdaVik.FormIns.InsType.Anicom)
-                Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() CallWith(dialog, "DialogIns_Load", dialog, EventArgs.Empty))
-                Assert.IsType(Of SqlClient.SqlException)(ex.InnerException)
-            End Using
+    Public Sub Ins_FromFormMain_AllInsurersOpenWithoutAnEditionAndTheirDialogStopsAtHiddenSql()
+        Dim enabled As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormIns)(Sub(f)
+                                           ' No edition in the registry: the edition check leaves all three insurers.
+                                           enabled = String.Join("|", {"btn_anicom", "btn_ipet", "btn_pf"}.Select(Function(n) Member(Of Button)(f, n).Enabled))
+                                           Press(f, "btn_anicom")
+                                           Press(f, "btn_close")
+                                       End Sub)
+            d.On(Of ValdaVik.DialogIns)(Sub(a) a.Close())
+            d.RunHandler(main, "btn_Etc1_Click", 10)
+            Dim ex = ScreenDriver.Cause(d.Errors.First())
+            Assert.IsAssignableFrom(Of SqlClient.SqlException)(ex)
+            Assert.Contains("DialogIns_Load", ex.StackTrace)
         End Using
+        Assert.Equal("True|True|True", enabled)
         Assert.Equal(0L, Count("MST_INS"))
     End Sub
 End Class
