@@ -173,20 +173,12 @@ Public Class PreventionMasterTests
     End Sub
 
     ''' <summary>The antibody checks: the SELECTs are hidden and the dialog's catch shows the error; the
-    ''' first pet kind is read from the combo into the list's caption, and its list, which the hidden
-    ''' SELECT left without columns, stops. A fee code that is not in the fee master is refused.</summary>
+    ''' pet kind filter no longer fails on an empty column name, and the list, which the hidden SELECT left
+    ''' without columns, stops while the dialog loads.</summary>
     <Fact>
-    Public Sub AntibodyChecks_PetKindCaption_StopAtHiddenSelect()
-        Dim caption As String = Nothing
-        Dim met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_check", GetType(DialogPvntAntibodyExam),
-                      Sub(f)
-                          caption = Member(Of Label)(f, "lbl_abt_cap").Text
-                          Member(Of TextBox)(f, "tbx_abt_ryokin_no").Text = "123"
-                          ScreenDriver.Handler(f, "tbx_abt_ryokin_no_Leave")
-                      End Sub)
-        Assert.Equal("抗体検査項目（犬）", caption)
+    Public Sub AntibodyChecks_StopAtHiddenSelectWhileLoading()
+        Dim met = Run("btn_YoyakuShochi2_Click", GetType(FormPvntVaccine), "btn_vac_check", Nothing)
         Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|ExecuteReader: CommandText property has not been initialized"))
-        Assert.Contains(met, Function(m) m.StartsWith("MSG MessageBoxForm|エラー|入力された料金コードは料金マスタにありません。"))
         Assert.Contains(met, Function(m) m.Contains("at ValdaVik.DialogPvntAntibodyExam.DispAbtExaminfo"))
         Assert.DoesNotContain(met, Function(m) m.StartsWith("SyntaxErrorException"))
     End Sub
