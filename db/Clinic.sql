@@ -250,9 +250,9 @@ CREATE TABLE MST_PRT_POS (
 
 -- 毛色マスタ (DialogPetHairColorAddEdit)
 CREATE TABLE MST_PET_HAIR_COLOR (
-    hair_color_id int,
+    SNO int,
     pet_kind_id int,
-    hair_color_name nvarchar(50) COLLATE NOCASE,
+    name nvarchar(50) COLLATE NOCASE,
     disp_order int
 );
 
@@ -459,4 +459,46 @@ CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
     seq int,
     general_name nvarchar(100) COLLATE NOCASE,
     kensa_item_name nvarchar(400) COLLATE NOCASE
+);
+
+-- 入力項目 (FormInput, DialogInputAddEdit): 受診区分・入院区分・ケージ番号をタブ区切りで持つ1行
+CREATE TABLE MST_INPUT (
+    input_kind nvarchar(20) COLLATE NOCASE,
+    visit_type_name nvarchar(4000) COLLATE NOCASE,
+    hosp_type_name nvarchar(4000) COLLATE NOCASE,
+    cage_no nvarchar(4000) COLLATE NOCASE
+);
+INSERT INTO MST_INPUT (input_kind, visit_type_name, hosp_type_name, cage_no) VALUES ('GLOBAL', '', '', '');
+
+-- 禁則文字 (FormTaboo, DialogTabooAddEdit): 数字のセット番号は利用者の登録、それ以外は固定
+CREATE TABLE MST_TABOO (
+    set_code nvarchar(10) COLLATE NOCASE,
+    name_char nvarchar(200) COLLATE NOCASE
+);
+
+-- ペットの種類・品種・毛色・性格・体型 (FormPetKind, DialogPet{Breed,Character,Build}AddEdit): 品種・毛色・性格は
+-- 通し番号 SNO、種類 pet_kind_id、名称 name、種類内の表示順 disp_order の同じ列を持つ
+ALTER TABLE MST_PET_KIND ADD COLUMN pet_kind_id int;
+ALTER TABLE MST_PET_KIND ADD COLUMN use_flag bit;
+ALTER TABLE MST_PET_KIND ADD COLUMN pet_kind_name nvarchar(50) COLLATE NOCASE;
+
+CREATE TABLE MST_PET_BREED (
+    SNO int,
+    pet_kind_id int,
+    name nvarchar(50) COLLATE NOCASE,
+    disp_order int
+);
+
+CREATE TABLE MST_PET_CHARACTER (
+    SNO int,
+    pet_kind_id int,
+    name nvarchar(50) COLLATE NOCASE,
+    disp_order int
+);
+
+CREATE TABLE MST_PET_BUILD (
+    pet_kind_id int,
+    build_no int,
+    build_name nvarchar(50) COLLATE NOCASE,
+    disp_order int
 );

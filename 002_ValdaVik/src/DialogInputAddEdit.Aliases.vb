@@ -1,50 +1,50 @@
-' DialogInputAddEdit: the titles and texts its pieces use (basmsg, the hidden table W.ap) and W.W's helpers (WControl).
+' DialogInputAddEdit: the titles and texts its pieces use (basmsg) and W.W's helpers (WControl).
 Partial Class DialogInputAddEdit
 
     Private NotInheritable Class basmsg
         Friend Shared ReadOnly Property tokpage_input_visit_title() As String
             Get
-                Return Global.W.ap.tokpage_input_visit_title()
+                Return "受診区分"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_visit() As String
             Get
-                Return Global.W.ap.tokpage_input_visit()
+                Return "visit_type_name"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_hosp_title() As String
             Get
-                Return Global.W.ap.tokpage_input_hosp_title()
+                Return "入院区分"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_hosp() As String
             Get
-                Return Global.W.ap.tokpage_input_hosp()
+                Return "hosp_type_name"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_cage_title() As String
             Get
-                Return Global.W.ap.tokpage_input_cage_title()
+                Return "ケージ番号"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_cage() As String
             Get
-                Return Global.W.ap.tokpage_input_cage()
+                Return "cage_no"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_addtitle() As String
             Get
-                Return Global.W.ap.tokpage_input_addtitle()
+                Return "の追加"
             End Get
         End Property
         Friend Shared ReadOnly Property tokpage_input_edittitle() As String
             Get
-                Return Global.W.ap.tokpage_input_edittitle()
+                Return "の変更"
             End Get
         End Property
         Friend Shared ReadOnly Property const_vbTab() As String
             Get
-                Return Global.W.ap.const_vbTab()
+                Return ControlChars.Tab
             End Get
         End Property
     End Class

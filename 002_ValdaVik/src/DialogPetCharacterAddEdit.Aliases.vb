@@ -1,27 +1,27 @@
-' DialogPetCharacterAddEdit: the titles, button texts and column names its pieces use (the hidden table W.ap).
+' DialogPetCharacterAddEdit: the titles, button texts and column names its pieces use.
 Partial Class DialogPetCharacterAddEdit
 
 
     Private NotInheritable Class Constant
         Friend Shared ReadOnly Property DLG_PETCHARACTER_TITLE_ADD() As String
             Get
-                Return Global.W.ap.DLG_PETCHARACTER_TITLE_ADD()
+                Return "性格の追加"
             End Get
         End Property
         Friend Shared ReadOnly Property DLG_PETCHARACTER_TITLE_EDIT() As String
             Get
-                Return Global.W.ap.DLG_PETCHARACTER_TITLE_EDIT()
+                Return "性格の変更"
             End Get
         End Property
         Friend NotInheritable Class BtnText
             Friend Shared ReadOnly Property Add() As String
                 Get
-                    Return Global.W.ap.BtnText_Add()
+                    Return "追加"
                 End Get
             End Property
             Friend Shared ReadOnly Property Edit() As String
                 Get
-                    Return Global.W.ap.BtnText_Edit()
+                    Return "変更"
                 End Get
             End Property
         End Class
@@ -29,22 +29,22 @@ Partial Class DialogPetCharacterAddEdit
             Friend NotInheritable Class Column
                 Friend Shared ReadOnly Property ID() As String
                     Get
-                        Return Global.W.ap.DB7_Column_ID()
+                        Return "SNO"
                     End Get
                 End Property
                 Friend Shared ReadOnly Property PetKindID() As String
                     Get
-                        Return Global.W.ap.DB7_Column_PetKindID()
+                        Return "pet_kind_id"
                     End Get
                 End Property
                 Friend Shared ReadOnly Property Name() As String
                     Get
-                        Return Global.W.ap.DB7_Column_Name()
+                        Return "name"
                     End Get
                 End Property
                 Friend Shared ReadOnly Property PurchaseNo() As String
                     Get
-                        Return Global.W.ap.DB7_Column_PurchaseNo()
+                        Return "disp_order"
                     End Get
                 End Property
             End Class

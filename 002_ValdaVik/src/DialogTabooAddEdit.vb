@@ -22,7 +22,7 @@ Public Class DialogTabooAddEdit
         Me.touched_user = touched_user
         Me.touched_fixed = touched_fixed
         If code_set IsNot Nothing Then
-            Me.row_edit = touched_user.Select(Global.W.ap.clm_set_code() & " = '" & code_set.Replace("'", "''") & "'")(0)
+            Me.row_edit = touched_user.Select("set_code" & " = '" & code_set.Replace("'", "''") & "'")(0)
         End If
 
     End Sub
@@ -34,14 +34,14 @@ Public Class DialogTabooAddEdit
             btn_ok.Text = "追加"
             Dim max_code As Integer = 0
             For Each row As DataRow In touched_user.Rows
-                max_code = Math.Max(max_code, CInt(row(Global.W.ap.clm_set_code())))
+                max_code = Math.Max(max_code, CInt(row("set_code")))
             Next
             tbx_set_code.Text = CStr(max_code + 1)
         Else
             Me.Text = "禁則文字の編集"
             btn_ok.Text = "変更"
-            tbx_set_code.Text = CStr(Me.row_edit(Global.W.ap.clm_set_code()))
-            tbx_name_char.Text = CStr(Me.row_edit(Global.W.ap.clm_name_char()))
+            tbx_set_code.Text = CStr(Me.row_edit("set_code"))
+            tbx_name_char.Text = CStr(Me.row_edit("name_char"))
         End If
 
         For Each tbx As TextBox In New TextBox() {tbx_set_code, tbx_name_char}
@@ -69,7 +69,7 @@ Public Class DialogTabooAddEdit
         End If
         For Each table As DataTable In New DataTable() {touched_user, touched_fixed}
             For Each row As DataRow In table.Rows
-                If row IsNot Me.row_edit AndAlso CStr(row(Global.W.ap.clm_set_code())) = code Then
+                If row IsNot Me.row_edit AndAlso CStr(row("set_code")) = code Then
                     MessageBox.Show("セット番号 " & code & " は登録済みです。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     tbx_set_code.Focus()
                     Exit Sub
@@ -79,13 +79,13 @@ Public Class DialogTabooAddEdit
 
         If Me.row_edit Is Nothing Then
             Dim new_dr As DataRow = touched_user.NewRow
-            new_dr(Global.W.ap.clm_set_code()) = code
-            new_dr(Global.W.ap.clm_name_char()) = tbx_name_char.Text
+            new_dr("set_code") = code
+            new_dr("name_char") = tbx_name_char.Text
             touched_user.Rows.Add(new_dr)
             code_new = code
         Else
-            Me.row_edit(Global.W.ap.clm_set_code()) = code
-            Me.row_edit(Global.W.ap.clm_name_char()) = tbx_name_char.Text
+            Me.row_edit("set_code") = code
+            Me.row_edit("name_char") = tbx_name_char.Text
             code_edit = code
         End If
 

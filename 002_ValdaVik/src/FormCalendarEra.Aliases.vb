@@ -1,41 +1,41 @@
-' FormCalendarEra: the captions and names its pieces use (the hidden table W.ap) and its result under the names its
+' FormCalendarEra: the captions and names its pieces use and its result under the names its
 ' callers read.
 Partial Class FormCalendarEra
 
     Private NotInheritable Class ResStrings
         Friend Shared ReadOnly Property btn_ok() As String
             Get
-                Return Global.W.ap.btn_ok()
+                Return "btn_ok"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_cancel() As String
             Get
-                Return Global.W.ap.btn_cancel()
+                Return "btn_cancel"
             End Get
         End Property
         Friend Shared ReadOnly Property DefaultNull() As String
             Get
-                Return Global.W.ap.DefaultNull()
+                Return ""
             End Get
         End Property
         Friend Shared ReadOnly Property pkscal() As String
             Get
-                Return Global.W.ap.pkscal()
+                Return "pkscal"
             End Get
         End Property
         Friend Shared ReadOnly Property MinDate() As String
             Get
-                Return Global.W.ap.MinDate()
+                Return "1900/01/01"
             End Get
         End Property
         Friend Shared ReadOnly Property PanelEx1() As String
             Get
-                Return Global.W.ap.PanelEx1()
+                Return "PanelEx1"
             End Get
         End Property
         Friend Shared ReadOnly Property FormCalendarEra() As String
             Get
-                Return Global.W.ap.FormCalendarEra()
+                Return "FormCalendarEra"
             End Get
         End Property
     End Class

@@ -1,15 +1,15 @@
-' FormCustSetting: the setting names its pieces use (the hidden table W.ap).
+' FormCustSetting: the setting names its pieces use.
 Partial Class FormCustSetting
 
     Private NotInheritable Class SI
         Friend Shared ReadOnly Property cnsv_DM_USERDEF() As String
             Get
-                Return Global.W.ap.cnsv_DM_USERDEF()
+                Return "DM（ユーザー定義）を更新しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property cnsv_GROUP_CUSTTYPE_NEXTREASON() As String
             Get
-                Return Global.W.ap.cnsv_GROUP_CUSTTYPE_NEXTREASON()
+                Return "顧客タイプ・次回アクションを更新しました。"
             End Get
         End Property
     End Class

@@ -1,184 +1,184 @@
-' FormInput: the messages, SQL and column names its pieces use (the hidden table W.ap), W.W's helpers, the connection
+' FormInput: the messages, SQL and column names its pieces use, W.W's helpers, the connection
 ' W.ad.W and the table W.ad.MST_INPUT.
 Partial Class FormInput
 
     Private Shared ReadOnly Property MSG_ADD_NOTICE() As String
         Get
-            Return Global.W.ap.MSG_ADD_NOTICE()
+            Return "追加しました。"
         End Get
     End Property
 
     Private Shared ReadOnly Property MSG_EDIT_NOTICE() As String
         Get
-            Return Global.W.ap.MSG_EDIT_NOTICE()
+            Return "変更しました。"
         End Get
     End Property
 
     Private Shared ReadOnly Property StringComma() As String
         Get
-            Return Global.W.ap.StringComma()
+            Return ControlChars.Tab
         End Get
     End Property
 
     Private Shared ReadOnly Property input_kbn_cage_no() As String
         Get
-            Return Global.W.ap.input_kbn_cage_no()
+            Return "cage_no"
         End Get
     End Property
 
     Private Shared ReadOnly Property input_kbn_hosp_type_name() As String
         Get
-            Return Global.W.ap.input_kbn_hosp_type_name()
+            Return "hosp_type_name"
         End Get
     End Property
 
     Private Shared ReadOnly Property input_kbn_visit_type_name() As String
         Get
-            Return Global.W.ap.input_kbn_visit_type_name()
+            Return "visit_type_name"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_conf_title() As String
         Get
-            Return Global.W.ap.msg_conf_title()
+            Return "確認"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_del() As String
         Get
-            Return Global.W.ap.msg_del()
+            Return "」を削除しました。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_del_confirm_pre() As String
         Get
-            Return Global.W.ap.msg_del_confirm_pre()
+            Return "「"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_del_confirm_suf() As String
         Get
-            Return Global.W.ap.msg_del_confirm_suf()
+            Return "」を削除してもよろしいですか？"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_del_confirm_title() As String
         Get
-            Return Global.W.ap.msg_del_confirm_title()
+            Return "削除確認"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_del_pre() As String
         Get
-            Return Global.W.ap.msg_del_pre()
+            Return "「"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_2() As String
         Get
-            Return Global.W.ap.msg_ng_2()
+            Return "ケージ番号は1件以上必要です。最後の1件は削除できません。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_4() As String
         Get
-            Return Global.W.ap.msg_ng_4()
+            Return "受診区分は1件以上必要です。最後の1件は削除できません。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_5() As String
         Get
-            Return Global.W.ap.msg_ng_5()
+            Return "入院区分は1件以上必要です。最後の1件は削除できません。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_6() As String
         Get
-            Return Global.W.ap.msg_ng_6()
+            Return "変更する入院区分を選択してください。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_7() As String
         Get
-            Return Global.W.ap.msg_ng_7()
+            Return "変更するケージ番号を選択してください。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_8() As String
         Get
-            Return Global.W.ap.msg_ng_8()
+            Return "変更する受診区分を選択してください。"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_ng_sql() As String
         Get
-            Return Global.W.ap.msg_ng_sql()
+            Return "：データベースの更新に失敗しました。" & ControlChars.NewLine
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_title() As String
         Get
-            Return Global.W.ap.msg_title()
+            Return "入力項目"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_update_confirm() As String
         Get
-            Return Global.W.ap.msg_update_confirm()
+            Return "入力項目を更新してもよろしいですか？"
         End Get
     End Property
 
     Private Shared ReadOnly Property msg_update_confirm2() As String
         Get
-            Return Global.W.ap.msg_update_confirm2()
+            Return "変更内容は保存されていません。閉じてもよろしいですか？"
         End Get
     End Property
 
     Private Shared ReadOnly Property sel_sql() As String
         Get
-            Return Global.W.ap.sel_sql()
+            Return "SELECT * FROM "
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_global_touroku_update() As String
         Get
-            Return Global.W.ap.sql_global_touroku_update()
+            Return "UPDATE "
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_set() As String
         Get
-            Return Global.W.ap.sql_set()
+            Return " SET "
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_update_cage_no_name() As String
         Get
-            Return Global.W.ap.sql_update_cage_no_name()
+            Return ", cage_no = N'"
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_update_hosp_type_name() As String
         Get
-            Return Global.W.ap.sql_update_hosp_type_name()
+            Return ", hosp_type_name = N'"
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_update_visit_type_name() As String
         Get
-            Return Global.W.ap.sql_update_visit_type_name()
+            Return "visit_type_name = N'"
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_value_end() As String
         Get
-            Return Global.W.ap.sql_value_end()
+            Return "'"
         End Get
     End Property
 
     Private Shared ReadOnly Property sql_where_kind_global() As String
         Get
-            Return Global.W.ap.sql_where_kind_global()
+            Return " WHERE input_kind = N'GLOBAL'"
         End Get
     End Property
 

@@ -1,4 +1,4 @@
-' FormPetKind: the members its pieces call: the texts and column names (the hidden table W.ap), the connection, the
+' FormPetKind: the members its pieces call: the texts and column names, the connection, the
 ' queries, value helpers, the shared tables and the grids' display; FormPetKindExtensions, the value helpers its
 ' pieces call as extensions.
 Partial Class FormPetKind
@@ -6,27 +6,27 @@ Partial Class FormPetKind
     Private NotInheritable Class MessageTitle
         Friend Shared ReadOnly Property ConfirmUpdate() As String
             Get
-                Return Global.W.ap.ConfirmUpdate()
+                Return "ペットの種類の設定を更新してもよろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property TitleConfirm() As String
             Get
-                Return Global.W.ap.TitleConfirm()
+                Return "確認"
             End Get
         End Property
         Friend Shared ReadOnly Property ConfirmCancel() As String
             Get
-                Return Global.W.ap.ConfirmCancel()
+                Return "変更内容は保存されていません。閉じてもよろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property Alert() As String
             Get
-                Return Global.W.ap.Alert()
+                Return "警告"
             End Get
         End Property
         Friend Shared ReadOnly Property SuccessRegist() As String
             Get
-                Return Global.W.ap.SuccessRegist()
+                Return "品種を追加しました。"
             End Get
         End Property
     End Class
@@ -34,37 +34,37 @@ Partial Class FormPetKind
     Private NotInheritable Class rsx
         Friend Shared ReadOnly Property noti_select_to_edit_row() As String
             Get
-                Return Global.W.ap.noti_select_to_edit_row()
+                Return "対象の行を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property msgbox_title_warning() As String
             Get
-                Return Global.W.ap.msgbox_title_warning()
+                Return "警告"
             End Get
         End Property
         Friend Shared ReadOnly Property noti_edit_ok() As String
             Get
-                Return Global.W.ap.noti_edit_ok()
+                Return "変更しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property error_is_last_row() As String
             Get
-                Return Global.W.ap.error_is_last_row()
+                Return "最後の1件は削除できません。"
             End Get
         End Property
         Friend Shared ReadOnly Property msgbox_title_ask_delete() As String
             Get
-                Return Global.W.ap.msgbox_title_ask_delete()
+                Return "削除確認"
             End Get
         End Property
         Friend Shared ReadOnly Property noti_delete_ok() As String
             Get
-                Return Global.W.ap.noti_delete_ok()
+                Return "削除しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property noti_add_ok() As String
             Get
-                Return Global.W.ap.noti_add_ok()
+                Return "追加しました。"
             End Get
         End Property
     End Class
@@ -72,165 +72,160 @@ Partial Class FormPetKind
     Private NotInheritable Class ws
         Friend Shared ReadOnly Property ask_delete_data() As String
             Get
-                Return Global.W.ap.ask_delete_data()
+                Return "「{0}」を削除してもよろしいですか？"
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property bia_index() As String
         Get
-            Return Global.W.ap.bia_index()
+            Return "disp_order"
         End Get
     End Property
 
     Private Shared ReadOnly Property bia_name() As String
         Get
-            Return Global.W.ap.bia_name()
+            Return "name"
         End Get
     End Property
 
     Private Shared ReadOnly Property bia_p_pk() As String
         Get
-            Return Global.W.ap.bia_p_pk()
+            Return "SNO"
         End Get
     End Property
 
     Private Shared ReadOnly Property bia_pk() As String
         Get
-            Return Global.W.ap.bia_pk()
+            Return "pet_kind_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property bia_pn() As String
         Get
-            Return Global.W.ap.bia_pn()
+            Return "build_no"
         End Get
     End Property
 
     Private Shared ReadOnly Property bia_title() As String
         Get
-            Return Global.W.ap.bia_title()
+            Return "build_name"
         End Get
     End Property
 
     Private Shared ReadOnly Property eq_qp() As String
         Get
-            Return Global.W.ap.eq_qp()
+            Return " = "
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_breed_name() As String
         Get
-            Return Global.W.ap.fn_breed_name()
+            Return "品種"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_breed_pk() As String
         Get
-            Return Global.W.ap.fn_breed_pk()
+            Return "SNO"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_build_pk() As String
         Get
-            Return Global.W.ap.fn_build_pk()
+            Return "build_no"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_character_name() As String
         Get
-            Return Global.W.ap.fn_character_name()
+            Return "性格"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_character_pk() As String
         Get
-            Return Global.W.ap.fn_character_pk()
+            Return "SNO"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_hc_name() As String
         Get
-            Return Global.W.ap.fn_hc_name()
+            Return "毛色"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_hc_pk() As String
         Get
-            Return Global.W.ap.fn_hc_pk()
+            Return "SNO"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_kind_index() As String
         Get
-            Return Global.W.ap.fn_kind_index()
+            Return "pet_kind_id"
         End Get
     End Property
 
     Private Shared ReadOnly Property fn_kind_pk() As String
         Get
-            Return Global.W.ap.fn_kind_pk()
+            Return "pet_kind_id"
         End Get
     End Property
     Private NotInheritable Class Common
-        Friend Shared ReadOnly Property TABL() As String
-            Get
-                Return Global.W.ap.TABL()
-            End Get
-        End Property
         Friend Shared ReadOnly Property C_FLD_PET_KIND() As String
             Get
-                Return Global.W.ap.C_FLD_PET_KIND()
+                Return "pet_kind_id"
             End Get
         End Property
         Friend Shared ReadOnly Property C_FLD_PET_KINDVALUE() As String
             Get
-                Return Global.W.ap.C_FLD_PET_KINDVALUE()
+                Return "use_flag"
             End Get
         End Property
         Friend Shared ReadOnly Property C_FLD_PET_KINDNAME() As String
             Get
-                Return Global.W.ap.C_FLD_PET_KINDNAME()
+                Return "pet_kind_name"
             End Get
         End Property
         Friend Shared ReadOnly Property C_GRD_PET_KINDNAME() As String
             Get
-                Return Global.W.ap.C_GRD_PET_KINDNAME()
+                Return "種類"
             End Get
         End Property
         Friend Shared ReadOnly Property C_DOG() As String
             Get
-                Return Global.W.ap.C_DOG()
+                Return "犬"
             End Get
         End Property
         Friend Shared ReadOnly Property C_CAT() As String
             Get
-                Return Global.W.ap.C_CAT()
+                Return "猫"
             End Get
         End Property
         Friend Shared ReadOnly Property W_PET_IKI() As String
             Get
-                Return Global.W.ap.W_PET_IKI()
+                Return "pet_kind_id"
             End Get
         End Property
         Friend Shared ReadOnly Property C_FLD_PET_BREED_NO() As String
             Get
-                Return Global.W.ap.C_FLD_PET_BREED_NO()
+                Return "name"
             End Get
         End Property
         Friend Shared ReadOnly Property C_FLD_PET_IKI_NO() As String
             Get
-                Return Global.W.ap.C_FLD_PET_IKI_NO()
+                Return "SNO"
             End Get
         End Property
         Friend Shared ReadOnly Property C_FLD_PET_BREED_DEL_YMD() As String
             Get
-                Return Global.W.ap.C_FLD_PET_BREED_DEL_YMD()
+                Return "disp_order"
             End Get
         End Property
         Friend Shared ReadOnly Property C_SORT_PET_IKI_NO_DESC() As String
             Get
-                Return Global.W.ap.C_SORT_PET_IKI_NO_DESC()
+                Return "SNO DESC"
             End Get
         End Property
         Friend NotInheritable Class TABLE

@@ -1,4 +1,4 @@
-' FormReserve: the notices its pieces use (the hidden table W.ap).
+' FormReserve: the notices its pieces use.
 Partial Class FormReserve
 
 
@@ -6,12 +6,12 @@ Partial Class FormReserve
         Friend NotInheritable Class DialogReserve
             Friend Shared ReadOnly Property RESERVE_LABEL_ADDED() As String
                 Get
-                    Return Global.W.ap.RESERVE_LABEL_ADDED()
+                    Return "予約ラベルを更新しました。"
                 End Get
             End Property
             Friend Shared ReadOnly Property RESERVE_DATES_ADDED() As String
                 Get
-                    Return Global.W.ap.RESERVE_DATES_ADDED()
+                    Return "予約受付期間を更新しました。"
                 End Get
             End Property
         End Class
