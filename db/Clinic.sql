@@ -502,3 +502,8 @@ CREATE TABLE MST_PET_BUILD (
     build_name nvarchar(50) COLLATE NOCASE,
     disp_order int
 );
+
+-- 医院情報のロゴ種別 (FormClinicData): 医院の文字ロゴの種別と文字、ロゴ種別マスタの種別名
+ALTER TABLE MST_CLINIC ADD COLUMN logo_type int;
+ALTER TABLE MST_CLINIC ADD COLUMN logo_text nvarchar(100) COLLATE NOCASE;
+ALTER TABLE MST_LOGO ADD COLUMN clinic_name_type nvarchar(50) COLLATE NOCASE;

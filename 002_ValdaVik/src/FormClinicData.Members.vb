@@ -1,4 +1,4 @@
-' FormClinicData: the members its pieces call: the texts and messages (the hidden table W.ap), the connection, the
+' FormClinicData: the members its pieces call: the texts and messages, the connection, the
 ' shared tables, the queries and the home image.
 Partial Class FormClinicData
 
@@ -11,142 +11,142 @@ Partial Class FormClinicData
         End Property
         Friend Shared ReadOnly Property clinic_name_type() As String
             Get
-                Return Global.W.ap.clinic_name_type()
+                Return "clinic_name_type"
             End Get
         End Property
         Friend Shared ReadOnly Property SoftWareName() As String
             Get
-                Return Global.W.ap.SoftWareName()
+                Return "System"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_name() As String
             Get
-                Return Global.W.ap.clinic_name()
+                Return "clinic_name"
             End Get
         End Property
         Friend Shared ReadOnly Property NODATA() As String
             Get
-                Return Global.W.ap.NODATA()
+                Return "データなし"
             End Get
         End Property
         Friend Shared ReadOnly Property postcode() As String
             Get
-                Return Global.W.ap.postcode()
+                Return "postcode"
             End Get
         End Property
         Friend Shared ReadOnly Property hyphen() As String
             Get
-                Return Global.W.ap.hyphen()
+                Return "-"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_director() As String
             Get
-                Return Global.W.ap.clinic_director()
+                Return "clinic_director"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_job_title() As String
             Get
-                Return Global.W.ap.clinic_job_title()
+                Return "clinic_job_title"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_nickname() As String
             Get
-                Return Global.W.ap.clinic_nickname()
+                Return "clinic_nickname"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_addr() As String
             Get
-                Return Global.W.ap.clinic_addr()
+                Return "clinic_addr"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_tel() As String
             Get
-                Return Global.W.ap.clinic_tel()
+                Return "clinic_tel"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_fax() As String
             Get
-                Return Global.W.ap.clinic_fax()
+                Return "clinic_fax"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_contact_info() As String
             Get
-                Return Global.W.ap.clinic_contact_info()
+                Return "clinic_contact_info"
             End Get
         End Property
         Friend Shared ReadOnly Property bank_name() As String
             Get
-                Return Global.W.ap.bank_name()
+                Return "bank_name"
             End Get
         End Property
         Friend Shared ReadOnly Property bank_account_no() As String
             Get
-                Return Global.W.ap.bank_account_no()
+                Return "bank_account_no"
             End Get
         End Property
         Friend Shared ReadOnly Property bank_account_name() As String
             Get
-                Return Global.W.ap.bank_account_name()
+                Return "bank_account_name"
             End Get
         End Property
         Friend Shared ReadOnly Property logo_type() As String
             Get
-                Return Global.W.ap.logo_type()
+                Return "logo_type"
             End Get
         End Property
         Friend Shared ReadOnly Property clinic_name_id() As String
             Get
-                Return Global.W.ap.clinic_name_id()
+                Return "clinic_name_id"
             End Get
         End Property
         Friend Shared ReadOnly Property logo_variable() As String
             Get
-                Return Global.W.ap.logo_variable()
+                Return "logo_variable"
             End Get
         End Property
         Friend Shared ReadOnly Property logo_text() As String
             Get
-                Return Global.W.ap.logo_text()
+                Return "logo_text"
             End Get
         End Property
         Friend Shared ReadOnly Property logo() As String
             Get
-                Return Global.W.ap.logo()
+                Return "logo"
             End Get
         End Property
         Friend Shared ReadOnly Property h1_font_size() As String
             Get
-                Return Global.W.ap.h1_font_size()
+                Return "h1_font_size"
             End Get
         End Property
         Friend Shared ReadOnly Property display_subtitle() As String
             Get
-                Return Global.W.ap.display_subtitle()
+                Return "display_subtitle"
             End Get
         End Property
         Friend Shared ReadOnly Property h2_text() As String
             Get
-                Return Global.W.ap.h2_text()
+                Return "h2_text"
             End Get
         End Property
         Friend Shared ReadOnly Property h1_bold() As String
             Get
-                Return Global.W.ap.h1_bold()
+                Return "h1_bold"
             End Get
         End Property
         Friend Shared ReadOnly Property img() As String
             Get
-                Return Global.W.ap.img()
+                Return "img"
             End Get
         End Property
         Friend Shared ReadOnly Property use_custom_home() As String
             Get
-                Return Global.W.ap.use_custom_home()
+                Return "use_custom_home"
             End Get
         End Property
         Friend Shared ReadOnly Property logo_img_clinic() As String
             Get
-                Return Global.W.ap.logo_img_clinic()
+                Return "logo_img_clinic"
             End Get
         End Property
     End Class
@@ -154,12 +154,12 @@ Partial Class FormClinicData
     Private NotInheritable Class MessageTitle
         Friend Shared ReadOnly Property ASK() As String
             Get
-                Return Global.W.ap.ASK()
+                Return "確認"
             End Get
         End Property
         Friend Shared ReadOnly Property WARNING() As String
             Get
-                Return Global.W.ap.WARNING()
+                Return "警告"
             End Get
         End Property
     End Class
@@ -167,25 +167,25 @@ Partial Class FormClinicData
     Private NotInheritable Class S_語法
         Friend Shared ReadOnly Property 字串_條件開頭() As String
             Get
-                Return Global.W.ap.字串_條件開頭()
+                Return ""
             End Get
         End Property
         Friend Shared ReadOnly Property 數值_條件相等() As String
             Get
-                Return Global.W.ap.數值_條件相等()
+                Return " = '"
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property altert() As String
         Get
-            Return Global.W.ap.altert()
+            Return "警告"
         End Get
     End Property
 
     Private Shared ReadOnly Property insert_img_title() As String
         Get
-            Return Global.W.ap.insert_img_title()
+            Return "ロゴ画像の選択"
         End Get
     End Property
 
@@ -210,20 +210,31 @@ Partial Class FormClinicData
     End Enum
 
     ''' <summary>
-    ''' メッセージ一覧: 各メッセージは W.ap の文字列表から自分の名前で読む
+    ''' メッセージ一覧: 各メッセージの文言
     ''' </summary>
     Private NotInheritable Class LM
         Friend Shared ReadOnly tbx_regist_msg As New LM()
         Friend Shared ReadOnly tbx_error_msg As New LM()
         Friend Shared Function Item(ByVal name As MessageNameList) As String
-            Return Global.W.ap.ResourceManager.GetString(name.ToString(), Global.W.ap.Culture)
+            Select Case name
+                Case MessageNameList.NO_CLINIC_INFO
+                    Return "医院情報が登録されていません。"
+                Case MessageNameList.SELECT_IMG
+                    Return "画像を選択してください。"
+                Case MessageNameList.SET_CLINIC_INFO
+                    Return "医院情報を登録してもよろしいですか？"
+                Case MessageNameList.FILE_OPEN_ERROR
+                    Return "画像ファイルを開けませんでした。"
+                Case Else
+                    Return "ホーム画像を変更します。よろしいですか？"
+            End Select
         End Function
     End Class
 
     Private NotInheritable Class S_類型
         Friend Shared ReadOnly Property 字串_空白() As String
             Get
-                Return Global.W.ap.字串_空白()
+                Return ""
             End Get
         End Property
         Friend Shared Function 數值_到_整數(ByVal value As Object) As Integer
