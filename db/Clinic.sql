@@ -478,9 +478,7 @@ CREATE TABLE MST_TABOO (
 
 -- ペットの種類・品種・毛色・性格・体型 (FormPetKind, DialogPet{Breed,Character,Build}AddEdit): 品種・毛色・性格は
 -- 通し番号 SNO、種類 pet_kind_id、名称 name、種類内の表示順 disp_order の同じ列を持つ
-ALTER TABLE MST_PET_KIND ADD COLUMN pet_kind_id int;
-ALTER TABLE MST_PET_KIND ADD COLUMN use_flag bit;
-ALTER TABLE MST_PET_KIND ADD COLUMN pet_kind_name nvarchar(50) COLLATE NOCASE;
+ALTER TABLE MST_PET_KIND ADD pet_kind_id int, use_flag bit, pet_kind_name nvarchar(50) COLLATE NOCASE;
 
 CREATE TABLE MST_PET_BREED (
     SNO int,
@@ -504,6 +502,25 @@ CREATE TABLE MST_PET_BUILD (
 );
 
 -- 医院情報のロゴ種別 (FormClinicData): 医院の文字ロゴの種別と文字、ロゴ種別マスタの種別名
-ALTER TABLE MST_CLINIC ADD COLUMN logo_type int;
-ALTER TABLE MST_CLINIC ADD COLUMN logo_text nvarchar(100) COLLATE NOCASE;
-ALTER TABLE MST_LOGO ADD COLUMN clinic_name_type nvarchar(50) COLLATE NOCASE;
+ALTER TABLE MST_CLINIC ADD logo_type int, logo_text nvarchar(100) COLLATE NOCASE;
+ALTER TABLE MST_LOGO ADD clinic_name_type nvarchar(50) COLLATE NOCASE;
+
+-- 周辺機器の設定 (FormCashDrawer): 機器コード f_marbnum ごとの使用フラグ f_marval と備考 (ポート番号) f_note;
+-- 画面が codename 列を足す
+CREATE TABLE TBL_MASTER (
+    f_marbnum int,
+    f_marval nvarchar(10) COLLATE NOCASE,
+    f_note nvarchar(50) COLLATE NOCASE
+);
+
+CREATE TABLE TBL_SETTING (
+    f_marbnum int,
+    f_marval nvarchar(10) COLLATE NOCASE,
+    f_note nvarchar(50) COLLATE NOCASE
+);
+
+CREATE TABLE TBL_PRINTER (
+    f_marbnum int,
+    f_marval nvarchar(10) COLLATE NOCASE,
+    f_note nvarchar(50) COLLATE NOCASE
+);
