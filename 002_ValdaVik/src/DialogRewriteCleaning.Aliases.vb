@@ -1,11 +1,14 @@
-' DialogRewriteCleaning: the messages (the hidden table W.ap by key) and the application's name under the names its
+' DialogRewriteCleaning: the messages by key and the application's name under the names its
 ' pieces use.
 Partial Public Class DialogRewriteCleaning
 
-    ''' <summary>メッセージ (文字列リソース W.ap をキーで引く)</summary>
+    ''' <summary>メッセージ (キーの文言)</summary>
     Private NotInheritable Class msgTbl
         Friend Shared Function getMsg(key As String) As String
-            Return Global.W.ap.ResourceManager.GetString(key, Global.W.ap.Culture)
+            If key = StationControl.AppName & ".CleaningExplanation" Then
+                Return "カードリーダーライターのクリーニングを行います。クリーニングカードを挿入して開始を押してください。"
+            End If
+            Return Nothing
         End Function
     End Class
 

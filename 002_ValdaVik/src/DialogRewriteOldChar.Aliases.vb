@@ -1,4 +1,4 @@
-' DialogRewriteOldChar: W.W's helpers and the hidden table W.ap under the names its pieces use.
+' DialogRewriteOldChar: W.W's helpers and the old character's column name under the names its pieces use.
 Partial Public Class DialogRewriteOldChar
 
     ''' <summary>共通処理 (W.W)</summary>
@@ -6,11 +6,11 @@ Partial Public Class DialogRewriteOldChar
         Inherits Global.W.W
     End Class
 
-    ' fields: 文字列リソース (W.ap) の別名
+    ' fields: 旧文字の列名
     Private NotInheritable Class fields
         Friend Shared ReadOnly Property old_char As String
             Get
-                Return Global.W.ap.old_char
+                Return "old_char"
             End Get
         End Property
     End Class

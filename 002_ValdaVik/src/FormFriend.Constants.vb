@@ -51,20 +51,20 @@ Partial Public Class FormFriend
     '接続文字列
     Private Shared ReadOnly constr As String = Global.W.ad.W
 
-    'メッセージ・レジストリ (文字列リソース W.ap)
+    'メッセージ・レジストリ (レジストリの値名と帳票の見出しは値そのもの、番号のメッセージは文字列リソース W.ap)
     Private Shared ReadOnly Property REG_SETTING As String
         Get
-            Return Global.W.ap.REG_SETTING
+            Return "Setting"
         End Get
     End Property
     Private Shared ReadOnly Property CTRL_HEADER_TXT1 As String
         Get
-            Return Global.W.ap.CTRL_HEADER_TXT1
+            Return "HeaderText1"
         End Get
     End Property
     Private Shared ReadOnly Property RP_EXP_HEADER_TXT As String
         Get
-            Return Global.W.ap.RP_EXP_HEADER_TXT
+            Return "フレンド一覧"
         End Get
     End Property
     Private Shared ReadOnly Property Msg320 As String

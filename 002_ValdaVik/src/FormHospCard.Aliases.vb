@@ -1,246 +1,246 @@
-' FormHospCard: the hidden table W.ap, the message keys, the connection, tables, report folders and W.W's helpers
-' under the names its pieces use.
+' FormHospCard: the column names and texts, the message keys, the hidden table W.ap (Language), the connection,
+' tables, report folders and W.W's helpers under the names its pieces use.
 Partial Public Class FormHospCard
 
-    ' WordConstHospCard: 文字列リソース (W.ap) の別名
+    ' WordConstHospCard: 診察券マスタの列名と追加する列の定義
     Private NotInheritable Class WordConstHospCard
         Friend Shared ReadOnly Property COL_ITEM As String
             Get
-                Return Global.W.ap.COL_ITEM
+                Return "COLUMN_NAME"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_BACK_IMG As String
             Get
-                Return Global.W.ap.ITEM_BACK_IMG
+                Return "back_img"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_NO_PRINT_IMG As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_NO_PRINT_IMG
+                Return "no_print_img_front"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_1 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_1
+                Return "pos_cust_no"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_1_COLOR As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_1_COLOR
+                Return "pos_cust_no_color"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_1_SIZE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_1_SIZE
+                Return "pos_cust_no_size"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_1_X As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_1_X
+                Return "pos_cust_no_x"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_1_Y As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_1_Y
+                Return "pos_cust_no_y"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_2 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_2
+                Return "pos_karte_no"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_3 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_3
+                Return "pos_cust_name"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_3_COLOR As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_3_COLOR
+                Return "pos_cust_name_color"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_3_SIZE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_3_SIZE
+                Return "pos_cust_name_size"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_3_WIDTH As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_3_WIDTH
+                Return "pos_cust_name_width"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_3_X As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_3_X
+                Return "pos_cust_name_x"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_3_Y As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_3_Y
+                Return "pos_cust_name_y"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_4 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_4
+                Return "pos_pet_name"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_4_COLOR As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_4_COLOR
+                Return "pos_pet_name_color"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_4_SIZE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_4_SIZE
+                Return "pos_pet_name_size"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_4_WIDTH As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_4_WIDTH
+                Return "pos_pet_name_width"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_4_X As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_4_X
+                Return "pos_pet_name_x"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_4_Y As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_4_Y
+                Return "pos_pet_name_y"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_5 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_5
+                Return "pos_pet_kind"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_5_COLOR As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_5_COLOR
+                Return "pos_pet_kind_color"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_5_SIZE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_5_SIZE
+                Return "pos_pet_kind_size"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_5_WIDTH As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_5_WIDTH
+                Return "pos_pet_kind_width"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_5_X As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_5_X
+                Return "pos_pet_kind_x"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_5_Y As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_5_Y
+                Return "pos_pet_kind_y"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_6 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_6
+                Return "pos_clinic_logo"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_6_SIZE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_6_SIZE
+                Return "pos_clinic_logo_size"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_6_X As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_6_X
+                Return "pos_clinic_logo_x"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_6_Y As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_6_Y
+                Return "pos_clinic_logo_y"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_7 As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_7
+                Return "pos_face"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_7_SIZE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_7_SIZE
+                Return "pos_face_size"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_7_X As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_7_X
+                Return "pos_face_x"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_POS_7_Y As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_POS_7_Y
+                Return "pos_face_y"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_DESIGN_TYPE As String
             Get
-                Return Global.W.ap.ITEM_DESIGN_TYPE
+                Return "design_type"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_FONT As String
             Get
-                Return Global.W.ap.ITEM_FONT
+                Return "font_name"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_FRONT_IMG As String
             Get
-                Return Global.W.ap.ITEM_FRONT_IMG
+                Return "front_img"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_MEDIA As String
             Get
-                Return Global.W.ap.ITEM_MEDIA
+                Return "print_media"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_MEDIA_BACK As String
             Get
-                Return Global.W.ap.ITEM_MEDIA_BACK
+                Return "print_media_back"
             End Get
         End Property
         Friend Shared ReadOnly Property ITEM_SCALE_DOWN As String
             Get
-                Return Global.W.ap.ITEM_SCALE_DOWN
+                Return "back_img_scale_down"
             End Get
         End Property
         Friend Shared ReadOnly Property VAL_BACK_IMG As String
             Get
-                Return Global.W.ap.VAL_BACK_IMG
+                Return "back_img varbinary(max) NULL"
             End Get
         End Property
         Friend Shared ReadOnly Property VAL_FRONT_IMG As String
             Get
-                Return Global.W.ap.VAL_FRONT_IMG
+                Return "front_img varbinary(max) NULL"
             End Get
         End Property
         Friend Shared ReadOnly Property VAL_SCALE_DOWN As String
             Get
-                Return Global.W.ap.VAL_SCALE_DOWN
+                Return "back_img_scale_down bit NOT NULL DEFAULT 0"
             End Get
         End Property
     End Class
 
-    ' WordConst: 文字列リソース (W.ap) の別名
+    ' WordConst: メッセージ
     Private NotInheritable Class WordConst
         Friend Shared ReadOnly Property msg_overwrite_default As String
             Get
-                Return Global.W.ap.msg_overwrite_default
+                Return "現在の診察券の設定を既定値で上書きしてもよろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property Question As String
             Get
-                Return Global.W.ap.Question
+                Return "確認"
             End Get
         End Property
     End Class
 
-    ' MsgStr: メッセージのキー (GetMsg で文字列リソース W.ap から引く)
+    ' MsgStr: メッセージのキー (GetMsg が文言を返す)
     Private NotInheritable Class MsgStr
         Friend Const APPLICATION_TITLE As String = "APPLICATION_TITLE"
         Friend Const CMNERROR As String = "CMNERROR"

@@ -130,7 +130,33 @@ Partial Public Class FormHospCard
     ''' メッセージをキーで取得する
     ''' </summary>
     Private Shared Function GetMsg(key As String) As String
-        Return Global.W.ap.ResourceManager.GetString(key, Global.W.ap.Culture)
+        Select Case key
+            Case MsgStr.APPLICATION_TITLE : Return "診察券設定"
+            Case MsgStr.CMNERROR : Return "エラー"
+            Case MsgStr.CMNERR_REPORTLAYOUT : Return "帳票のレイアウトファイル "
+            Case MsgStr.CMNERR_REPORT_NOFILE : Return " が見つかりません。"
+            Case MsgStr.CMNPREVIEW_FILEFILTER : Return "画像ファイル (*.jpg;*.bmp;*.gif;*.png)|*.jpg;*.jpeg;*.bmp;*.gif;*.png"
+            Case MsgStr.HOSPERR_IMAGETYPE : Return "画像ファイル (jpg, bmp, gif, png) を選んでください。"
+            Case MsgStr.HOSPHOR_NAMECARD : Return "85.6mm"
+            Case MsgStr.HOSPVER_COMMENT : Return "54mm"
+            Case MsgStr.HOSPLBL_COMMENT : Return "お客様番号 000001 カルテ番号 000001"
+            Case MsgStr.HOSPLBL_NAMECARD : Return "000001 - 000001"
+            Case MsgStr.HOSPLBL_MONITOR : Return "お客様番号 000001"
+            Case MsgStr.HOSPLBL_OTHER : Return "000001"
+            Case MsgStr.HOSPPREFRO_BACKGROUND : Return "Background"
+            Case MsgStr.HOSPPREFRO_CUSTNAME : Return "CustName"
+            Case MsgStr.HOSPPREFRO_CUSTNO : Return "CustNo"
+            Case MsgStr.HOSPPREFRO_FACE : Return "Face"
+            Case MsgStr.HOSPPREFRO_LOGO : Return "Logo"
+            Case MsgStr.HOSPPREFRO_PETKIND : Return "PetKind"
+            Case MsgStr.HOSPPREFRO_PETNAME : Return "PetName"
+            Case MsgStr.HOSPREPFILE_FRONT : Return "HospCard.xml"
+            Case MsgStr.HOSPREPFILEFRONT_LAYOUT : Return "HospCardFront"
+            Case MsgStr.HOSPREPFILE_BACKLAYOUT : Return "HospCardBack"
+            Case MsgStr.HOSPSELECT_IMGDIR : Return ""
+            Case MsgStr.HOSPSELECT_IMGFILE : Return "画像ファイルの選択"
+            Case Else : Return Nothing
+        End Select
     End Function
 #End Region
 
