@@ -1,320 +1,320 @@
-' FormRewriteCard: the SQL, data, registry names, messages, print type names and flags its pieces use (the hidden
+' FormRewriteCard: the SQL, data, registry names, messages and print type names its pieces use, the flags (the hidden
 ' table W.ap), the connection and the tables (W.ad).
 Partial Public Class FormRewriteCard
 
-    ' sqls: 文字列リソース (W.ap) の別名
+    ' sqls: SQL と列名
     Private NotInheritable Class sqls
         Friend NotInheritable Class def_co
             Friend Shared ReadOnly Property settings As String
                 Get
-                    Return Global.W.ap.def_co_settings
+                    Return " SET label_kind = 2"
                 End Get
             End Property
         End Class
         Friend NotInheritable Class name_list
             Friend Shared ReadOnly Property attention As String
                 Get
-                    Return Global.W.ap.name_list_attention
+                    Return "attention"
                 End Get
             End Property
             Friend Shared ReadOnly Property card_kind As String
                 Get
-                    Return Global.W.ap.name_list_card_kind
+                    Return "card_kind"
                 End Get
             End Property
             Friend Shared ReadOnly Property erase_density_r As String
                 Get
-                    Return Global.W.ap.name_list_erase_density_r
+                    Return "erase_density_r"
                 End Get
             End Property
             Friend Shared ReadOnly Property erase_density_w As String
                 Get
-                    Return Global.W.ap.name_list_erase_density_w
+                    Return "erase_density_w"
                 End Get
             End Property
             Friend Shared ReadOnly Property fullname As String
                 Get
-                    Return Global.W.ap.name_list_fullname
+                    Return "fullname"
                 End Get
             End Property
             Friend Shared ReadOnly Property label_kind As String
                 Get
-                    Return Global.W.ap.name_list_label_kind
+                    Return "label_kind"
                 End Get
             End Property
             Friend Shared ReadOnly Property line As String
                 Get
-                    Return Global.W.ap.name_list_line
+                    Return "line"
                 End Get
             End Property
             Friend Shared ReadOnly Property name_ex As String
                 Get
-                    Return Global.W.ap.name_list_name_ex
+                    Return "name_ex"
                 End Get
             End Property
             Friend Shared ReadOnly Property print_density_r As String
                 Get
-                    Return Global.W.ap.name_list_print_density_r
+                    Return "print_density_r"
                 End Get
             End Property
             Friend Shared ReadOnly Property print_density_w As String
                 Get
-                    Return Global.W.ap.name_list_print_density_w
+                    Return "print_density_w"
                 End Get
             End Property
             Friend Shared ReadOnly Property print_info As String
                 Get
-                    Return Global.W.ap.name_list_print_info
+                    Return "print_info"
                 End Get
             End Property
             Friend Shared ReadOnly Property prt_pos As String
                 Get
-                    Return Global.W.ap.name_list_prt_pos
+                    Return "prt_pos"
                 End Get
             End Property
             Friend Shared ReadOnly Property prt_type As String
                 Get
-                    Return Global.W.ap.name_list_prt_type
+                    Return "prt_type"
                 End Get
             End Property
             Friend Shared ReadOnly Property pval As String
                 Get
-                    Return Global.W.ap.name_list_pval
+                    Return "pval"
                 End Get
             End Property
             Friend Shared ReadOnly Property use_flg As String
                 Get
-                    Return Global.W.ap.name_list_use_flg
+                    Return "use_flg"
                 End Get
             End Property
         End Class
         Friend Shared ReadOnly Property SELECT_FROM As String
             Get
-                Return Global.W.ap.SELECT_FROM
+                Return "SELECT * FROM "
             End Get
         End Property
     End Class
 
-    ' datas: 文字列リソース (W.ap) の別名
+    ' datas: SQL の区切り
     Private NotInheritable Class datas
         Friend Shared ReadOnly Property BIKO_SEPA As String
             Get
-                Return Global.W.ap.BIKO_SEPA
+                Return " "
             End Get
         End Property
         Friend Shared ReadOnly Property SETTING_DATA As String
             Get
-                Return Global.W.ap.SETTING_DATA
+                Return "UPDATE "
             End Get
         End Property
         Friend Shared ReadOnly Property SETTING_DATA_END As String
             Get
-                Return Global.W.ap.SETTING_DATA_END
+                Return ";"
             End Get
         End Property
         Friend Shared ReadOnly Property SPEC_SETT_DATA As String
             Get
-                Return Global.W.ap.SPEC_SETT_DATA
+                Return " VALUES ("
             End Get
         End Property
         Friend Shared ReadOnly Property SPEC_SETT_DATA_END As String
             Get
-                Return Global.W.ap.SPEC_SETT_DATA_END
+                Return ");"
             End Get
         End Property
         Friend Shared ReadOnly Property STR_DELIM As String
             Get
-                Return Global.W.ap.STR_DELIM
+                Return "'"
             End Get
         End Property
         Friend Shared ReadOnly Property STR_SEPA As String
             Get
-                Return Global.W.ap.STR_SEPA
+                Return ", N'"
             End Get
         End Property
     End Class
 
-    ' REG_SETTINGS: 文字列リソース (W.ap) の別名
+    ' REG_SETTINGS: 設定の更新 SQL の各列
     Private NotInheritable Class REG_SETTINGS
         Friend Shared ReadOnly Property attention As String
             Get
-                Return Global.W.ap.attention
+                Return ", attention = N'"
             End Get
         End Property
         Friend Shared ReadOnly Property card_kind As String
             Get
-                Return Global.W.ap.card_kind
+                Return ", card_kind = "
             End Get
         End Property
         Friend Shared ReadOnly Property eras_density_r As String
             Get
-                Return Global.W.ap.eras_density_r
+                Return ", erase_density_r = "
             End Get
         End Property
         Friend Shared ReadOnly Property eras_density_w As String
             Get
-                Return Global.W.ap.eras_density_w
+                Return ", erase_density_w = "
             End Get
         End Property
         Friend Shared ReadOnly Property fullname As String
             Get
-                Return Global.W.ap.fullname
+                Return ", fullname = "
             End Get
         End Property
         Friend Shared ReadOnly Property label_kind As String
             Get
-                Return Global.W.ap.label_kind
+                Return ", label_kind = "
             End Get
         End Property
         Friend Shared ReadOnly Property name_ex As String
             Get
-                Return Global.W.ap.name_ex
+                Return ", name_ex = N'"
             End Get
         End Property
         Friend Shared ReadOnly Property print_flg_1 As String
             Get
-                Return Global.W.ap.print_flg_1
+                Return ", print_flg_1 = "
             End Get
         End Property
         Friend Shared ReadOnly Property print_flg_2 As String
             Get
-                Return Global.W.ap.print_flg_2
+                Return ", print_flg_2 = "
             End Get
         End Property
         Friend Shared ReadOnly Property print_flg_3 As String
             Get
-                Return Global.W.ap.print_flg_3
+                Return ", print_flg_3 = "
             End Get
         End Property
         Friend Shared ReadOnly Property print_info As String
             Get
-                Return Global.W.ap.print_info
+                Return ", print_info = N'"
             End Get
         End Property
         Friend Shared ReadOnly Property print_type As String
             Get
-                Return Global.W.ap.print_type
+                Return ", print_type = "
             End Get
         End Property
         Friend Shared ReadOnly Property prt_density_r As String
             Get
-                Return Global.W.ap.prt_density_r
+                Return ", print_density_r = "
             End Get
         End Property
         Friend Shared ReadOnly Property prt_density_w As String
             Get
-                Return Global.W.ap.prt_density_w
+                Return ", print_density_w = "
             End Get
         End Property
         Friend Shared ReadOnly Property prt_pos As String
             Get
-                Return Global.W.ap.prt_pos
+                Return ", prt_pos = "
             End Get
         End Property
         Friend Shared ReadOnly Property prt_type As String
             Get
-                Return Global.W.ap.prt_type
+                Return ", prt_type = N'"
             End Get
         End Property
         Friend Shared ReadOnly Property use_flg As String
             Get
-                Return Global.W.ap.use_flg
+                Return " SET use_flg = "
             End Get
         End Property
     End Class
 
-    ' REG_SPEC_SETTINGS: 文字列リソース (W.ap) の別名
+    ' REG_SPEC_SETTINGS: 印字内容の追加 SQL の値
     Private NotInheritable Class REG_SPEC_SETTINGS
         Friend Shared ReadOnly Property now_date As String
             Get
-                Return Global.W.ap.now_date
+                Return "GETDATE()"
             End Get
         End Property
         Friend Shared ReadOnly Property report_show As String
             Get
-                Return Global.W.ap.report_show
+                Return ", 1, "
             End Get
         End Property
         Friend Shared ReadOnly Property version As String
             Get
-                Return Global.W.ap.version
+                Return ", 0"
             End Get
         End Property
     End Class
 
-    ' msg: 文字列リソース (W.ap) の別名
+    ' msg: メッセージ
     Private NotInheritable Class msg
         Friend NotInheritable Class body
             Friend Shared ReadOnly Property confirm_update As String
                 Get
-                    Return Global.W.ap.body_confirm_update
+                    Return "再交付カードの設定を更新してもよろしいですか？"
                 End Get
             End Property
             Friend Shared ReadOnly Property no_port_selected As String
                 Get
-                    Return Global.W.ap.body_no_port_selected
+                    Return "ポート番号を選択してください。"
                 End Get
             End Property
             Friend Shared ReadOnly Property update_failed As String
                 Get
-                    Return Global.W.ap.body_update_failed
+                    Return "再交付カードの設定を更新できませんでした。"
                 End Get
             End Property
         End Class
         Friend NotInheritable Class capt
             Friend Shared ReadOnly Property error_msg As String
                 Get
-                    Return Global.W.ap.capt_error_msg
+                    Return "エラー"
                 End Get
             End Property
             Friend Shared ReadOnly Property notice As String
                 Get
-                    Return Global.W.ap.capt_notice
+                    Return "確認"
                 End Get
             End Property
             Friend Shared ReadOnly Property warning As String
                 Get
-                    Return Global.W.ap.capt_warning
+                    Return "注意"
                 End Get
             End Property
         End Class
     End Class
 
-    ' print_type_name: 文字列リソース (W.ap) の別名
+    ' print_type_name: 印字種類の名前
     Private NotInheritable Class print_type_name
         Friend Shared ReadOnly Property TYPE_1 As String
             Get
-                Return Global.W.ap.TYPE_1
+                Return "1"
             End Get
         End Property
         Friend Shared ReadOnly Property TYPE_2 As String
             Get
-                Return Global.W.ap.TYPE_2
+                Return "2"
             End Get
         End Property
         Friend Shared ReadOnly Property TYPE_3 As String
             Get
-                Return Global.W.ap.TYPE_3
+                Return "3"
             End Get
         End Property
         Friend Shared ReadOnly Property TYPE_4 As String
             Get
-                Return Global.W.ap.TYPE_4
+                Return "4"
             End Get
         End Property
         Friend Shared ReadOnly Property TYPE_5 As String
             Get
-                Return Global.W.ap.TYPE_5
+                Return "5"
             End Get
         End Property
         Friend Shared ReadOnly Property TYPE_6 As String
             Get
-                Return Global.W.ap.TYPE_6
+                Return "6"
             End Get
         End Property
         Friend Shared ReadOnly Property TYPE_7 As String
             Get
-                Return Global.W.ap.TYPE_7
+                Return "7"
             End Get
         End Property
     End Class

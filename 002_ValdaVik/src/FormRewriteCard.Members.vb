@@ -131,295 +131,295 @@ Partial Public Class FormRewriteCard
     Private Shared ReadOnly appHeaderBkColor As Color = Global.W.ad.colorB2
     Private Shared ReadOnly disableColor As Color = SystemColors.Control
 
-    'メッセージ・SQL・レジストリ (文字列リソース W.ap)
+    'メッセージ・SQL・レジストリ・印字見本
     Private Shared ReadOnly Property msgCancel As String
         Get
-            Return Global.W.ap.msgCancel
+            Return "変更内容は保存されていません。閉じてもよろしいですか？"
         End Get
     End Property
     Private Shared ReadOnly Property msgTitle As String
         Get
-            Return Global.W.ap.msgTitle
+            Return "確認"
         End Get
     End Property
     Private Shared ReadOnly Property msgCntChangeFontSizeNoSize As String
         Get
-            Return Global.W.ap.msgCntChangeFontSizeNoSize
+            Return "この印字種類の見本がありません。"
         End Get
     End Property
     Private Shared ReadOnly Property msgAttentionOver As String
         Get
-            Return Global.W.ap.msgAttentionOver
+            Return "注意事項が長すぎます。印字できる文字数以内にしてください。"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortNoNoneMsg As String
         Get
-            Return Global.W.ap.rewritePortNoNoneMsg
+            Return "未選択"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortNoNotAvailableMsg As String
         Get
-            Return Global.W.ap.rewritePortNoNotAvailableMsg
+            Return "（使用できません）"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortNoNoneLblMsg As String
         Get
-            Return Global.W.ap.rewritePortNoNoneLblMsg
+            Return "未選択"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortNoWarningLineDispayMsg As String
         Get
-            Return Global.W.ap.rewritePortNoWarningLineDispayMsg
+            Return "番号表示で使用中です。"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortNoWarningKenKoubai3Msg As String
         Get
-            Return Global.W.ap.rewritePortNoWarningKenKoubai3Msg
+            Return "券売機で使用中です。"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortNoWarningScaleMsg As String
         Get
-            Return Global.W.ap.rewritePortNoWarningScaleMsg
+            Return "体重計で使用中です。"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrtTestLbl As String
         Get
-            Return Global.W.ap.rewritePrtTestLbl
+            Return "テスト印字"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrtTestRandWLbl As String
         Get
-            Return Global.W.ap.rewritePrtTestRandWLbl
+            Return "テスト印字（書き換え）"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePortTestPrintingMsg As String
         Get
-            Return Global.W.ap.rewritePortTestPrintingMsg
+            Return "テスト印字中です。しばらくお待ちください。"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrtTestTitleSyurui0 As String
         Get
-            Return Global.W.ap.rewritePrtTestTitleSyurui0
+            Return "白(片面)"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrtTestTitleSyurui1 As String
         Get
-            Return Global.W.ap.rewritePrtTestTitleSyurui1
+            Return "白(両面)"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrtTestTitleSyurui2 As String
         Get
-            Return Global.W.ap.rewritePrtTestTitleSyurui2
+            Return "ローイコ"
         End Get
     End Property
     Private Shared ReadOnly Property ModelNameAbsV31 As String
         Get
-            Return Global.W.ap.ModelNameAbsV31
+            Return "ABS-V31"
         End Get
     End Property
     Private Shared ReadOnly Property ModelNameAbsV31_UC As String
         Get
-            Return Global.W.ap.ModelNameAbsV31_UC
+            Return "ABS-V31UC"
         End Get
     End Property
     Private Shared ReadOnly Property ModelNameAbsV31_UE As String
         Get
-            Return Global.W.ap.ModelNameAbsV31_UE
+            Return "ABS-V31UE"
         End Get
     End Property
     Private Shared ReadOnly Property ModelNameAbsV31_UF As String
         Get
-            Return Global.W.ap.ModelNameAbsV31_UF
+            Return "ABS-V31UF"
         End Get
     End Property
     Private Shared ReadOnly Property ModelPortNoAbsV31ErrorMsg As String
         Get
-            Return Global.W.ap.ModelPortNoAbsV31ErrorMsg
+            Return "選択したポートはABS-V31のポートではありません。"
         End Get
     End Property
     Private Shared ReadOnly Property ModelPortNoAbsV31ErrorTitle As String
         Get
-            Return Global.W.ap.ModelPortNoAbsV31ErrorTitle
+            Return "ポート番号の設定"
         End Get
     End Property
     Private Shared ReadOnly Property Rewrite_printtest_nextdate As String
         Get
-            Return Global.W.ap.Rewrite_printtest_nextdate
+            Return "次回予定日"
         End Get
     End Property
     Private Shared ReadOnly Property Rewrite_printtest_nextdatearrived As String
         Get
-            Return Global.W.ap.Rewrite_printtest_nextdatearrived
+            Return "次回来院日"
         End Get
     End Property
     Private Shared ReadOnly Property Rewrite_printtest_pntype1 As String
         Get
-            Return Global.W.ap.Rewrite_printtest_pntype1
+            Return "２５／０１／０１"
         End Get
     End Property
     Private Shared ReadOnly Property Rewrite_printtest_pntype2 As String
         Get
-            Return Global.W.ap.Rewrite_printtest_pntype2
+            Return "2025/01/01"
         End Get
     End Property
     Private Shared ReadOnly Property Rewrite_printtest_pntypevnt As String
         Get
-            Return Global.W.ap.Rewrite_printtest_pntypevnt
+            Return "予防接種"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePtQuestionMarks As String
         Get
-            Return Global.W.ap.rewritePtQuestionMarks
+            Return "？？？？"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRepRoiko8TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRepRoiko8TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRepRoiko10TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRepRoiko10TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRepRoiko10DRT As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRepRoiko10DRT
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRepREPF100 As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRepREPF100
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRepHasshaShiki8TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRepHasshaShiki8TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRepHasshaShiki10TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRepHasshaShiki10TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrtTypeNameRepHasshaShiki10DRT As String
         Get
-            Return Global.W.ap.rewritePrtTypeNameRepHasshaShiki10DRT
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRoiko8TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRoiko8TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRoiko10TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRoiko10TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameRoiko10DRT As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameRoiko10DRT
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameREPF100 As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameREPF100
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameHasshaShiki8TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameHasshaShiki8TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameHasshaShiki10TPR As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameHasshaShiki10TPR
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeNameHasshaShiki10DRT As String
         Get
-            Return Global.W.ap.rewritePrintTypeNameHasshaShiki10DRT
+            Return "○○動物病院 ○○　様 ポチ 次回予定日 ２５／０１／０１ 狂犬病予防 混合ワクチン フィラリア ノミ・ダニ 健康診断 ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊ ＊＊＊＊＊＊＊＊＊＊"
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeInfoLbl As String
         Get
-            Return Global.W.ap.rewritePrintTypeInfoLbl
+            Return "印字種類："
         End Get
     End Property
     Private Shared ReadOnly Property rewritePrintTypeInforLblKkn As String
         Get
-            Return Global.W.ap.rewritePrintTypeInforLblKkn
+            Return "　行数："
         End Get
     End Property
     Private Shared ReadOnly Property Now_BiscountName As String
         Get
-            Return Global.W.ap.Now_BiscountName
+            Return "○○"
         End Get
     End Property
     Private Shared ReadOnly Property Sql_Update_Single_Port As String
         Get
-            Return Global.W.ap.Sql_Update_Single_Port
+            Return "DELETE FROM "
         End Get
     End Property
     Private Shared ReadOnly Property Sql_update_spec_sett As String
         Get
-            Return Global.W.ap.Sql_update_spec_sett
+            Return " SET rewrite_card = 1"
         End Get
     End Property
     Private Shared ReadOnly Property Sql_update_spec_sett_dummy As String
         Get
-            Return Global.W.ap.Sql_update_spec_sett_dummy
+            Return " SET rewrite_card = 0"
         End Get
     End Property
     Private Shared ReadOnly Property INSERT_TEXT_Format As String
         Get
-            Return Global.W.ap.INSERT_TEXT_Format
+            Return "INSERT INTO "
         End Get
     End Property
     Private Shared ReadOnly Property prt_type_absv31 As String
         Get
-            Return Global.W.ap.prt_type_absv31
+            Return "ABS-V31"
         End Get
     End Property
     Private Shared ReadOnly Property prt_type_repf100 As String
         Get
-            Return Global.W.ap.prt_type_repf100
+            Return "REP-F100"
         End Get
     End Property
     Private Shared ReadOnly Property C_REG_USER_KEY As String
         Get
-            Return Global.W.ap.C_REG_USER_KEY
+            Return "Port"
         End Get
     End Property
     Private Shared ReadOnly Property C_REG_USER_KEY_CUST As String
         Get
-            Return Global.W.ap.C_REG_USER_KEY_CUST
+            Return "CustomerDisplay"
         End Get
     End Property
     Private Shared ReadOnly Property REG_ROIKO_PROG As String
         Get
-            Return Global.W.ap.REG_ROIKO_PROG
+            Return "RoikoPrint.exe"
         End Get
     End Property
     Private Shared ReadOnly Property PrintTestCmd As String
         Get
-            Return Global.W.ap.PrintTestCmd
+            Return "PRINTTEST"
         End Get
     End Property
     Private Shared ReadOnly Property PrintTestCmdOption As String
         Get
-            Return Global.W.ap.PrintTestCmdOption
+            Return "TEST"
         End Get
     End Property
     Private Shared ReadOnly Property convLine As String
         Get
-            Return Global.W.ap.convLine
+            Return "line_cnt"
         End Get
     End Property
     Private Shared ReadOnly Property convPrint As String
         Get
-            Return Global.W.ap.convPrint
+            Return "print_str"
         End Get
     End Property
 #End Region
