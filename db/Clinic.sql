@@ -524,3 +524,5 @@ CREATE TABLE TBL_PRINTER (
     f_marval nvarchar(10) COLLATE NOCASE,
     f_note nvarchar(50) COLLATE NOCASE
 );
+-- キャッシュドロアの行 (機器コード 4): 画面は codename 列を足した後に3列の INSERT をするので、行は初めからある
+INSERT INTO TBL_MASTER (f_marbnum, f_marval, f_note) VALUES (4, '0', '');

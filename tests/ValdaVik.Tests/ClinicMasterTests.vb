@@ -129,12 +129,34 @@ Public Class ClinicMasterTests
     End Sub
 
     <Fact>
-    Public Sub Input_StopsAtItsHiddenQuery()
-        Dim shown As Boolean
-        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormInput)("btn_Pet3_Click", "btn_cancel", shown)
-        Assert.True(shown)
-        Dim ex = ScreenDriver.Cause(errors.Single())
-        Assert.IsType(Of SqlClient.SqlException)(ex)
-        Assert.Contains("FormInput.FormInput_Load", ex.StackTrace)
+    Public Sub Input_AddsAVisitType_KeepsTheLastCage_AndSaves()
+        Sql("UPDATE MST_INPUT SET visit_type_name = @p0, hosp_type_name = N'入院', cage_no = N'1'", "初診" & vbTab & "再診")
+        Dim listed As Integer
+        Dim result As DialogResult = DialogResult.None
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogInputAddEdit)(Sub(f)
+                                                      Member(Of TextBox)(f, "tbx_input").Text = "健診"
+                                                      Press(f, "btn_ok")
+                                                  End Sub)
+            d.On(Of ValdaVik.FormInput)(Sub(f)
+                                             Dim visit = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_visit_type")
+                                             listed = visit.Rows.Count - visit.Rows.Fixed
+                                             ' The only cage number cannot be deleted: a message, nothing removed.
+                                             Dim cage = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_cage_no")
+                                             cage.Row = cage.Rows.Fixed
+                                             Press(f, "btn_cage_no_delete")
+                                             Press(f, "btn_visit_type_add")
+                                             d.Answers.Enqueue(DialogResult.Yes)
+                                             Press(f, "btn_ok")
+                                             result = f.DialogResult
+                                         End Sub)
+            d.RunHandler(main, "btn_Pet3_Click")
+            Assert.Empty(d.Errors)
+            Assert.Contains(d.Messages, Function(m) m.Contains("ケージ番号は1件以上必要です。"))
+        End Using
+        Assert.Equal(2, listed)
+        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal({"初診" & vbTab & "再診" & vbTab & "健診|入院|1"},
+                     RowTexts("SELECT visit_type_name, hosp_type_name, cage_no FROM MST_INPUT"))
     End Sub
 End Class

@@ -49,8 +49,8 @@ Public Class DeviceTests
         Using form As New ValdaVik.FormRewriteCard, driver As New DeviceDriver
             driver.On(Of ValdaVik.FormRewriteCard)(Sub(f) f.Close())
             form.ShowDialog()
-            ' Load's Init reads the corner table with SQL from the hidden strings (sqls.SELECT_FROM &
-            ' DbInfo.TableCorner, W.ap); the read fails there and Init has no handler for it.
+            ' Load's Init reads the corner table, whose name is hidden (DbInfo.TableCorner, W.ad); the
+            ' read fails there and Init has no handler for it.
             Dim failure As Exception = Assert.Single(driver.Errors)
             Assert.Contains("Init", failure.StackTrace)
             Assert.Equal(0, driver.Boxes)
@@ -58,15 +58,34 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub CashDrawer_Open_ShowsTheDbErrorAtItsHiddenMasterTable()
-        Using form As New ValdaVik.FormCashDrawer, driver As New DeviceDriver
-            driver.On(Of ValdaVik.FormCashDrawer)(Sub(f) f.Close())
-            form.ShowDialog()
-            ' load_data's SQL names its tables through the hidden strings (DB.TBL_MASTER, TBLFLD, W.ap):
-            ' its catch shows the database's message, then set_form_value finds no settings row.
-            Assert.Equal(1, driver.Boxes)
-            Assert.IsType(Of NullReferenceException)(Assert.Single(driver.Errors))
+    Public Sub CashDrawer_SavesTheDrawerInUse_AfterACancelledConfirmation()
+        Sql("DELETE FROM TBL_MASTER")
+        Sql("INSERT INTO TBL_MASTER (f_marbnum, f_marval, f_note) VALUES (4, '0', '')")
+        Dim shownUnused As Boolean
+        Dim port As String = Nothing
+        Dim results As New List(Of DialogResult)
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormCashDrawer)(Sub(f)
+                                                  shownUnused = Field(Of RadioButton)(f, "rbtn_not_use").Checked
+                                                  port = Field(Of Label)(f, "lbl_port_no").Text
+                                                  Field(Of RadioButton)(f, "rbtn_use").Checked = True
+                                                  Field(Of RadioButton)(f, "rbtn_pc415").Checked = True
+                                                  ' Cancel at the confirmation keeps the screen open and saves nothing.
+                                                  d.Answers.Enqueue(DialogResult.Cancel)
+                                                  Press(f, "btn_ok")
+                                                  results.Add(f.DialogResult)
+                                                  d.Answers.Enqueue(DialogResult.OK)
+                                                  Press(f, "btn_ok")
+                                                  results.Add(f.DialogResult)
+                                              End Sub)
+            d.RunHandler(main, "btn_etc8_Click")
+            Assert.Empty(d.Errors)
         End Using
+        Assert.True(shownUnused)
+        Assert.Equal("未選択", port)
+        Assert.Equal({DialogResult.None, DialogResult.OK}, results.ToArray())
+        ' The screen added its drawer-type column; with no port chosen the note keeps the flag value.
+        Assert.Equal({"1|1|1"}, RowTexts("SELECT f_marval, f_note, codename FROM TBL_MASTER WHERE f_marbnum = 4"))
     End Sub
 
     ''' <summary>A designer control (WithEvents: a property) or field by name.</summary>

@@ -212,15 +212,43 @@ Public Class GeneralMasterTests
     End Sub
 
     <Fact>
-    Public Sub Taboo_StopsAtItsMaster()
-        Dim shown As Boolean
-        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormTaboo)("btn_Etc4_Click", "btn_cancel", shown)
-        ' FormMain keeps the cautions button hidden; its handler still opens the screen, whose
-        ' table's columns are named only by hidden text.
-        Assert.True(shown)
-        Dim ex = ScreenDriver.Cause(errors.Single())
-        Assert.Contains("MST_TABOO", ex.Message)
-        Assert.Contains("FormTaboo.ReadTaboo", ex.StackTrace)
+    Public Sub Taboo_AddsASet_RefusesATakenNumber_SaveStopsAtItsHiddenInsert()
+        Sql("DELETE FROM MST_TABOO")
+        Sql("INSERT INTO MST_TABOO (set_code, name_char) VALUES ('1', N'ア'), ('2', N'イ'), ('A', N'ン')")
+        Dim proposed As String = Nothing
+        Dim listed As Integer
+        Dim afterSave As DialogResult = DialogResult.Abort
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogTabooAddEdit)(Sub(f)
+                                                      Dim code = Box(Of TextBox)(f, "tbx_set_code")
+                                                      proposed = code.Text
+                                                      ' A number already taken is refused and the dialog stays open.
+                                                      code.Text = "1"
+                                                      Box(Of TextBox)(f, "tbx_name_char").Text = "ウ"
+                                                      Press(f, "btn_ok")
+                                                      code.Text = proposed
+                                                      Press(f, "btn_ok")
+                                                  End Sub)
+            d.On(Of ValdaVik.FormTaboo)(Sub(f)
+                                             Press(f, "btn_add")
+                                             Dim user = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_user")
+                                             listed = user.Rows.Count - user.Rows.Fixed
+                                             d.Answers.Enqueue(DialogResult.OK)
+                                             Press(f, "btn_ok")
+                                             afterSave = f.DialogResult
+                                             Press(f, "btn_cancel")
+                                         End Sub)
+            ' FormMain keeps the button hidden; its handler still opens the screen.
+            d.RunHandler(main, "btn_Etc4_Click")
+            Assert.Empty(d.Errors)
+            Assert.Contains(d.Messages, Function(m) m.Contains("セット番号 1 は登録済みです。"))
+        End Using
+        Assert.Equal("3", proposed)
+        Assert.Equal(3, listed)
+        ' The insert's column list is hidden text: the database refuses it, the screen rolls the
+        ' delete back, shows the error and stays open.
+        Assert.Equal(DialogResult.None, afterSave)
+        Assert.Equal({"1|ア", "2|イ", "A|ン"}, RowTexts("SELECT set_code, name_char FROM MST_TABOO ORDER BY set_code"))
     End Sub
 
     <Fact>

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The pet masters FormMain opens. Pet kinds: their tables' columns are named only by hidden text
-''' (W.ap), so the stand-in holds no such tables and the screen stops at its first read.
+''' The pet masters FormMain opens: pet kinds with their breeds, hair colours and characters, and
+''' the diet, feed and food lists.
 ''' </summary>
 Public Class PetMasterTests
     Implements IClassFixture(Of SqlServerFixture)
@@ -9,13 +9,49 @@ Public Class PetMasterTests
     End Sub
 
     <Fact>
-    Public Sub PetKind_StopsAtItsFirstMaster()
-        Dim shown As Boolean
-        Dim errors = ScreenDriver.OpenAndLeave(Of ValdaVik.FormPetKind)("btn_Pet1_Click", "btn_cancel", shown)
-        Assert.True(shown)
-        Dim ex = ScreenDriver.Cause(errors.Single())
-        Assert.Contains("no such table", ex.Message)
-        Assert.Contains("FormPetKind.FormPetKind_Load", ex.StackTrace)
+    Public Sub PetKind_ListsTheDogsBreedsAndAddsOne_SaveStopsAtItsHiddenSql()
+        Sql("DELETE FROM MST_PET_KIND")
+        Sql("INSERT INTO MST_PET_KIND (pet_kind_id, use_flag, pet_kind_name) VALUES (1, 1, N'犬'), (2, 1, N'猫')")
+        Sql("DELETE FROM MST_PET_BREED")
+        Sql("INSERT INTO MST_PET_BREED (SNO, pet_kind_id, name, disp_order) VALUES (1, 1, N'柴犬', 1), (2, 1, N'秋田犬', 2)")
+        Sql("DELETE FROM MST_PET_HAIR_COLOR")
+        Sql("INSERT INTO MST_PET_HAIR_COLOR (SNO, pet_kind_id, name, disp_order) VALUES (1, 1, N'茶', 1)")
+        Sql("DELETE FROM MST_PET_CHARACTER")
+        Sql("DELETE FROM MST_PET_BUILD")
+        Dim listed As Integer
+        Dim added As Integer = -1
+        Dim afterSave As DialogResult = DialogResult.Abort
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogPetBreedAddEdit)(Sub(f)
+                                                         Member(Of TextBox)(f, "tbx_name").Text = "豆柴"
+                                                         Press(f, "btn_ok")
+                                                     End Sub)
+            d.On(Of ValdaVik.FormPetKind)(Sub(f)
+                                               ' The first kind (the dog) is selected: its breeds and colours are listed.
+                                               Dim breed = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_breed")
+                                               listed = breed.Rows.Count - breed.Rows.Fixed
+                                               ' Editing a colour with none selected only asks for a row.
+                                               Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_haircolor").Row = -1
+                                               Press(f, "btn_haircolor_edit")
+                                               Press(f, "btn_breed_add")
+                                               added = breed.FindRow("豆柴", breed.Rows.Fixed, breed.Cols("品種").Index, True, True, False)
+                                               d.Answers.Enqueue(DialogResult.Yes)
+                                               Press(f, "btn_ok")
+                                               afterSave = f.DialogResult
+                                               d.Answers.Enqueue(DialogResult.Yes)
+                                               Press(f, "btn_cancel")
+                                           End Sub)
+            d.RunHandler(main, "btn_Pet1_Click")
+            Assert.Empty(d.Errors)
+            Assert.Contains(d.Messages, Function(m) m.Contains("対象の行を選択してください。"))
+            Assert.Contains(d.Messages, Function(m) m.Contains("ペットの種類の設定を更新してもよろしいですか？"))
+        End Using
+        Assert.Equal(2, listed)
+        Assert.True(added > 0)
+        ' The save's delete statements are hidden text: the database refuses them, the screen rolls
+        ' back, shows the error and stays open.
+        Assert.Equal(DialogResult.None, afterSave)
+        Assert.Equal({"柴犬", "秋田犬"}, RowTexts("SELECT name FROM MST_PET_BREED ORDER BY SNO"))
     End Sub
 
     <Fact>

@@ -91,12 +91,11 @@ Public Class SystemMasterTests
             Dim ex = FormEvents.Load(form)
             Assert.IsType(Of IndexOutOfRangeException)(ex)
             Assert.Contains("ReadDefault", ex.StackTrace)
-            ' The print's layout file name is hidden too (Language.get), so printing stops where
-            ' the layout path is built, before the preview.
+            ' The print looks for its layout file in the program's folder; with none there it says
+            ' so and prints nothing.
             ex = FormEvents.Click(form, "btn_print_front_Click")
-            Assert.IsType(Of ArgumentNullException)(ex)
-            Assert.Contains("btn_print_front_Click", ex.StackTrace)
-            Assert.Empty(d.Seen)
+            Assert.Null(ex)
+            Assert.Single(d.Seen)
         End Using
         Assert.Equal(1L, Count("MST_ID_HOSP_SETTING"))
         Assert.Equal(0L, Count("MST_ID_HOSP_CARD"))
