@@ -116,8 +116,9 @@ Partial Public Class FormPetKind
         ' === 前処理 ===
         EraseNotice()
 
-        ' If nothing was changed, the form closes without asking.
-        If Not Me.fSetData Then
+        ' If nothing was changed, the form closes without asking. The pieces mark a change under
+        ' their own names (fSetData, _need_refresh, m_blnDirty).
+        If Not (Me.fSetData OrElse _need_refresh OrElse m_blnDirty) Then
             ' === 終了処理 ===
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
             Exit Sub

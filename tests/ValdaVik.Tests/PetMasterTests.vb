@@ -55,6 +55,41 @@ Public Class PetMasterTests
     End Sub
 
     <Fact>
+    Public Sub PetKind_AddsACharacter_KeepsTheLastOne_CancelAsksFirst()
+        Sql("DELETE FROM MST_PET_KIND")
+        Sql("INSERT INTO MST_PET_KIND (pet_kind_id, use_flag, pet_kind_name) VALUES (1, 1, N'犬'), (2, 1, N'猫')")
+        Sql("DELETE FROM MST_PET_CHARACTER")
+        Sql("INSERT INTO MST_PET_CHARACTER (SNO, pet_kind_id, name, disp_order) VALUES (1, 1, N'おとなしい', 1)")
+        Dim listed As String() = Nothing
+        Dim result As DialogResult = DialogResult.None
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogPetCharacterAddEdit)(Sub(f)
+                                                             Member(Of TextBox)(f, "tbx_name").Text = "人懐こい"
+                                                             Press(f, "btn_ok")
+                                                         End Sub)
+            d.On(Of ValdaVik.FormPetKind)(Sub(f)
+                                               ' The dog's only character cannot be deleted: a message, nothing removed.
+                                               Dim character = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_character")
+                                               character.Row = character.Rows.Fixed
+                                               Press(f, "btn_delete_character")
+                                               Press(f, "btn_add_character")
+                                               listed = Enumerable.Range(character.Rows.Fixed, character.Rows.Count - character.Rows.Fixed).Select(Function(r) CStr(character(r, "性格"))).ToArray()
+                                               ' The added character is unsaved, so closing asks first.
+                                               d.Answers.Enqueue(DialogResult.Yes)
+                                               Press(f, "btn_cancel")
+                                               result = f.DialogResult
+                                           End Sub)
+            d.RunHandler(main, "btn_Pet1_Click")
+            Assert.Empty(d.Errors)
+            Assert.Contains(d.Messages, Function(m) m.Contains("最後の1件は削除できません。"))
+            Assert.Contains(d.Messages, Function(m) m.Contains("変更内容は保存されていません。閉じてもよろしいですか？"))
+        End Using
+        Assert.Equal({"おとなしい", "人懐こい"}, listed.OrderBy(Function(n) n, StringComparer.Ordinal).ToArray())
+        Assert.Equal(DialogResult.Cancel, result)
+        Assert.Equal({"おとなしい"}, RowTexts("SELECT name FROM MST_PET_CHARACTER"))
+    End Sub
+
+    <Fact>
     Public Sub PetCommon_SavesTheListsAfterADelete_AddStopsAtItsDialogsHiddenColumn()
         Sql("DELETE FROM MST_PET_DIETARY")
         Sql("INSERT INTO MST_PET_DIETARY (cmn_dietary, cmn_disp_order) VALUES (N'缶詰', 1), (N'ドライフード', 2)")
