@@ -3,8 +3,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The device jobs of ValdaVik against the device stand-ins (stubs/Devices): the rewrite card's
-''' test print through W.AbsControl and the card reader/writer stand-in, and the cash drawer's
-''' settings screen.
+''' test print through W.AbsControl and the card reader/writer stand-in, its opening from FormMain,
+''' and the cash drawer's settings screen.
 ''' </summary>
 Public Class DeviceTests
     Implements IClassFixture(Of SqlServerFixture)
@@ -54,6 +54,17 @@ Public Class DeviceTests
             Dim failure As Exception = Assert.Single(driver.Errors)
             Assert.Contains("Init", failure.StackTrace)
             Assert.Equal(0, driver.Boxes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RewriteCard_FromFormMain_StopsAtItsHiddenPrinterKey()
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.RunHandler(main, "btn_rewrite_card_Click")
+            ' The printer's registry key and value are named by hidden text, so no printer is found:
+            ' the handler says so and leaves the screen unopened.
+            Assert.Empty(d.Errors)
+            Assert.StartsWith("MessageBoxForm", d.Messages.Single())
         End Using
     End Sub
 
