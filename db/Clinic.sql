@@ -250,9 +250,9 @@ CREATE TABLE MST_PRT_POS (
 
 -- 毛色マスタ (DialogPetHairColorAddEdit)
 CREATE TABLE MST_PET_HAIR_COLOR (
-    hair_color_id int,
+    SNO int,
     pet_kind_id int,
-    hair_color_name nvarchar(50) COLLATE NOCASE,
+    name nvarchar(50) COLLATE NOCASE,
     disp_order int
 );
 
@@ -563,3 +563,68 @@ ALTER TABLE MST_PRT_SETTING ADD spec_deposit nvarchar(20) COLLATE NOCASE;
 ALTER TABLE MST_PRT_SETTING ADD spec_unpaid nvarchar(20) COLLATE NOCASE;
 ALTER TABLE MST_PRT_POS ADD spec_pos_a4 nvarchar(20) COLLATE NOCASE;
 ALTER TABLE MST_PRT_POS ADD spec_pos_b5b6 nvarchar(20) COLLATE NOCASE;
+-- 入力項目 (FormInput, DialogInputAddEdit): 受診区分・入院区分・ケージ番号をタブ区切りで持つ1行
+CREATE TABLE MST_INPUT (
+    input_kind nvarchar(20) COLLATE NOCASE,
+    visit_type_name nvarchar(4000) COLLATE NOCASE,
+    hosp_type_name nvarchar(4000) COLLATE NOCASE,
+    cage_no nvarchar(4000) COLLATE NOCASE
+);
+INSERT INTO MST_INPUT (input_kind, visit_type_name, hosp_type_name, cage_no) VALUES ('GLOBAL', '', '', '');
+
+-- 禁則文字 (FormTaboo, DialogTabooAddEdit): 数字のセット番号は利用者の登録、それ以外は固定
+CREATE TABLE MST_TABOO (
+    set_code nvarchar(10) COLLATE NOCASE,
+    name_char nvarchar(200) COLLATE NOCASE
+);
+
+-- ペットの種類・品種・毛色・性格・体型 (FormPetKind, DialogPet{Breed,Character,Build}AddEdit): 品種・毛色・性格は
+-- 通し番号 SNO、種類 pet_kind_id、名称 name、種類内の表示順 disp_order の同じ列を持つ
+ALTER TABLE MST_PET_KIND ADD pet_kind_id int, use_flag bit, pet_kind_name nvarchar(50) COLLATE NOCASE;
+
+CREATE TABLE MST_PET_BREED (
+    SNO int,
+    pet_kind_id int,
+    name nvarchar(50) COLLATE NOCASE,
+    disp_order int
+);
+
+CREATE TABLE MST_PET_CHARACTER (
+    SNO int,
+    pet_kind_id int,
+    name nvarchar(50) COLLATE NOCASE,
+    disp_order int
+);
+
+CREATE TABLE MST_PET_BUILD (
+    pet_kind_id int,
+    build_no int,
+    build_name nvarchar(50) COLLATE NOCASE,
+    disp_order int
+);
+
+-- 医院情報のロゴ種別 (FormClinicData): 医院の文字ロゴの種別と文字、ロゴ種別マスタの種別名
+ALTER TABLE MST_CLINIC ADD logo_type int, logo_text nvarchar(100) COLLATE NOCASE;
+ALTER TABLE MST_LOGO ADD clinic_name_type nvarchar(50) COLLATE NOCASE;
+
+-- 周辺機器の設定 (FormCashDrawer): 機器コード f_marbnum ごとの使用フラグ f_marval と備考 (ポート番号) f_note;
+-- 画面が codename 列を足す
+CREATE TABLE TBL_MASTER (
+    f_marbnum int,
+    f_marval nvarchar(10) COLLATE NOCASE,
+    f_note nvarchar(50) COLLATE NOCASE
+);
+
+CREATE TABLE TBL_SETTING (
+    f_marbnum int,
+    f_marval nvarchar(10) COLLATE NOCASE,
+    f_note nvarchar(50) COLLATE NOCASE
+);
+
+CREATE TABLE TBL_PRINTER (
+    f_marbnum int,
+    f_marval nvarchar(10) COLLATE NOCASE,
+    f_note nvarchar(50) COLLATE NOCASE
+);
+-- キャッシュドロアの行 (機器コード 4): 画面は codename 列を足した後に3列の INSERT をするので、行は初めからある
+INSERT INTO TBL_MASTER (f_marbnum, f_marval, f_note) VALUES (4, '0', '');
