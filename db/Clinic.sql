@@ -463,8 +463,6 @@ CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
 
 -- 予防のマスタ: 動物種類の名前と使用 (DialogPvntVaccine, DialogPvntFilaria の種類の一覧)、フィラリア
 -- (DialogPvntFilaria)、フィラリアの推奨月 (DialogPvntFilaMonth: 1行)、狂犬病の保健所 (DialogPvntKyoken)
-ALTER TABLE MST_PET_KIND ADD KIND_NAME nvarchar(50) COLLATE NOCASE;
-ALTER TABLE MST_PET_KIND ADD USE_FLG bit NOT NULL DEFAULT 1;
 
 CREATE TABLE MST_PVNT_FILARIA (
     fila_id INTEGER PRIMARY KEY,

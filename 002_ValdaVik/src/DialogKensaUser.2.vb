@@ -8,7 +8,7 @@ Partial Class DialogKensaUser
 
     ' 文字列と列名
     Private Shared ReadOnly ATTENTION_CMN_TOUROKU As String = "登録します。よろしいですか？"
-    Private Shared ReadOnly COLMUN_KIND2_NAME1 As String = "KIND_NAME"
+    Private Shared ReadOnly COLMUN_KIND2_NAME1 As String = "pet_kind_name"
     Private Shared ReadOnly TITLE_CMN_CONFIRM As String = "確認"
 
     ''' <summary>

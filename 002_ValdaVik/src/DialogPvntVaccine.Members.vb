@@ -43,9 +43,9 @@ Partial Public Class DialogPvntVaccine
     Private Const OTHER_KIND As String = "kind"
 
     '類別 (MST_PET_KIND)
-    Private Const FILTER_PET_KIND As String = "USE_FLG = 1"
+    Private Const FILTER_PET_KIND As String = "use_flag = 1"
     Private Const SORT_PET_KIND As String = "SNO"
-    Private Const COL_PET_KIND_NAME As String = "KIND_NAME"
+    Private Const COL_PET_KIND_NAME As String = "pet_kind_name"
     Private Const CAT_KIND As String = "猫"
     Private Const DOG_KIND As String = "犬"
     Private Const HAMSTER_KIND As String = "ハムスター"

@@ -130,7 +130,7 @@ Public Class PreventionMasterTests
     ''' <summary>The pet kinds the vaccine and heartworm lists offer (MST_PET_KIND: 犬, 猫 in use).</summary>
     Private Shared Sub PetKinds()
         Sql("DELETE FROM MST_PET_KIND")
-        Sql("INSERT INTO MST_PET_KIND (SNO, KIND_NAME, USE_FLG) VALUES (1, N'犬', 1), (2, N'猫', 1)")
+        Sql("INSERT INTO MST_PET_KIND (SNO, pet_kind_id, pet_kind_name, use_flag) VALUES (1, 1, N'犬', 1), (2, 2, N'猫', 1)")
     End Sub
 
     ''' <summary>The vaccine list reads its two rows and the pet kinds in use; an edit with no row chosen
