@@ -460,3 +460,11 @@ CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
     general_name nvarchar(100) COLLATE NOCASE,
     kensa_item_name nvarchar(400) COLLATE NOCASE
 );
+
+-- 電子カルテのマスタ (DialogEkarteInquiryTpl 定型文)
+CREATE TABLE MST_INQUIRY_TPL (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    INQUIRY_TITLE nvarchar(100) COLLATE NOCASE,
+    INIT_TEXT nvarchar(2000) COLLATE NOCASE,
+    INQUIRY_NO int
+);

@@ -1,202 +1,202 @@
-' DialogEkarteInquiryTpl: the names its pieces use (RS and Ea are the hidden table W.ap, Util hands on to W.W and
-' W.ad) and the delete SQL of the estimate kinds.
+' DialogEkarteInquiryTpl: the SQL pieces and column names (RS) and the messages (Ea) its pieces use, Util hands on to W.W
+' and W.ad, and the delete SQL of the templates.
 Partial Public Class DialogEkarteInquiryTpl
     Private NotInheritable Class RS
         Friend Shared ReadOnly Property CBnrItbDellCol() As String
             Get
-                Return Global.W.ap.CBnrItbDellCol()
+                Return "ID = "
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbIdCol() As String
             Get
-                Return Global.W.ap.CBnrItbIdCol()
+                Return "ID"
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbInsertFilter() As String
             Get
-                Return Global.W.ap.CBnrItbInsertFilter()
+                Return ""
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbO() As String
             Get
-                Return Global.W.ap.CBnrItbO()
+                Return " ORDER BY ID"
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbScolName() As String
             Get
-                Return Global.W.ap.CBnrItbScolName()
+                Return "INQUIRY_TITLE"
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbTCol() As String
             Get
-                Return Global.W.ap.CBnrItbTCol()
+                Return "INQUIRY_NO"
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbTWhere() As String
             Get
-                Return Global.W.ap.CBnrItbTWhere()
+                Return "INQUIRY_NO = "
             End Get
         End Property
         Friend Shared ReadOnly Property CBnrItbTplCol() As String
             Get
-                Return Global.W.ap.CBnrItbTplCol()
+                Return "INIT_TEXT"
             End Get
         End Property
         Friend Shared ReadOnly Property CGridNameCol() As String
             Get
-                Return Global.W.ap.CGridNameCol()
+                Return "INQUIRY_TITLE"
             End Get
         End Property
         Friend Shared ReadOnly Property CGridTplCol() As String
             Get
-                Return Global.W.ap.CGridTplCol()
+                Return "INIT_TEXT"
             End Get
         End Property
         Friend Shared ReadOnly Property Comma() As String
             Get
-                Return Global.W.ap.Comma()
+                Return ","
             End Get
         End Property
         Friend Shared ReadOnly Property InBnrItbEnd() As String
             Get
-                Return Global.W.ap.InBnrItbEnd()
+                Return ");"
             End Get
         End Property
         Friend Shared ReadOnly Property InBnrItbScolName() As String
             Get
-                Return Global.W.ap.InBnrItbScolName()
+                Return "INQUIRY_TITLE, "
             End Get
         End Property
         Friend Shared ReadOnly Property InBnrItbT() As String
             Get
-                Return Global.W.ap.InBnrItbT()
+                Return "INSERT INTO "
             End Get
         End Property
         Friend Shared ReadOnly Property InBnrItbTCol() As String
             Get
-                Return Global.W.ap.InBnrItbTCol()
+                Return " ("
             End Get
         End Property
         Friend Shared ReadOnly Property InBnrItbTplCol() As String
             Get
-                Return Global.W.ap.InBnrItbTplCol()
+                Return "INIT_TEXT, INQUIRY_NO)"
             End Get
         End Property
         Friend Shared ReadOnly Property InBnrItbValues() As String
             Get
-                Return Global.W.ap.InBnrItbValues()
+                Return " VALUES ("
             End Get
         End Property
         Friend Shared ReadOnly Property Quote() As String
             Get
-                Return Global.W.ap.Quote()
+                Return "'"
             End Get
         End Property
         Friend Shared ReadOnly Property QuoteComma() As String
             Get
-                Return Global.W.ap.QuoteComma()
+                Return ",'"
             End Get
         End Property
         Friend Shared ReadOnly Property ScBnrItbTCol() As String
             Get
-                Return Global.W.ap.ScBnrItbTCol()
+                Return "SELECT * FROM "
             End Get
         End Property
         Friend Shared ReadOnly Property DeleteFrom() As String
             Get
-                Return Global.W.ap.DeleteFrom()
+                Return "DELETE FROM "
             End Get
         End Property
         Friend Shared ReadOnly Property WhereIdIn() As String
             Get
-                Return Global.W.ap.WhereIdIn()
+                Return " WHERE ID IN ("
             End Get
         End Property
     End Class
     Private NotInheritable Class Ea
         Friend Shared ReadOnly Property AttentionCapital() As String
             Get
-                Return Global.W.ap.AttentionCapital()
+                Return "注意"
             End Get
         End Property
         Friend Shared ReadOnly Property CancelSubmit() As String
             Get
-                Return Global.W.ap.CancelSubmit()
+                Return "キャンセル"
             End Get
         End Property
         Friend Shared ReadOnly Property CheckDeleteSelection() As String
             Get
-                Return Global.W.ap.CheckDeleteSelection()
+                Return "削除"
             End Get
         End Property
         Friend Shared ReadOnly Property CheckSelection() As String
             Get
-                Return Global.W.ap.CheckSelection()
+                Return "編集"
             End Get
         End Property
         Friend Shared ReadOnly Property ConfirmDelete() As String
             Get
-                Return Global.W.ap.ConfirmDelete()
+                Return "削除の確認"
             End Get
         End Property
         Friend Shared ReadOnly Property DeleteCompleted() As String
             Get
-                Return Global.W.ap.DeleteCompleted()
+                Return "」を削除しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property DeletePane1() As String
             Get
-                Return Global.W.ap.DeletePane1()
+                Return "「"
             End Get
         End Property
         Friend Shared ReadOnly Property DeletePane2() As String
             Get
-                Return Global.W.ap.DeletePane2()
+                Return "」を削除してもよろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property DemagedData() As String
             Get
-                Return Global.W.ap.DemagedData()
+                Return "データの更新に失敗しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property EditTargetSelectionMessage() As String
             Get
-                Return Global.W.ap.EditTargetSelectionMessage()
+                Return "対象の行を選択してください。"
             End Get
         End Property
         Friend Shared ReadOnly Property NemRegisterCompleted() As String
             Get
-                Return Global.W.ap.NemRegisterCompleted()
+                Return "定型文を登録しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property NemUpdateCompleted() As String
             Get
-                Return Global.W.ap.NemUpdateCompleted()
+                Return "定型文を更新しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property OKCancel() As String
             Get
-                Return Global.W.ap.OKCancel()
+                Return "確認"
             End Get
         End Property
         Friend Shared ReadOnly Property OperatorEqual() As String
             Get
-                Return Global.W.ap.OperatorEqual()
+                Return " = "
             End Get
         End Property
         Friend Shared ReadOnly Property OrderAsc() As String
             Get
-                Return Global.W.ap.OrderAsc()
+                Return " ASC"
             End Get
         End Property
         Friend Shared ReadOnly Property SecondryCloseConfirmation() As String
             Get
-                Return Global.W.ap.SecondryCloseConfirmation()
+                Return "変更が保存されていません。閉じてもよろしいですか？"
             End Get
         End Property
         Friend Shared ReadOnly Property UpdateConfirmation() As String
             Get
-                Return Global.W.ap.UpdateConfirmation()
+                Return "定型文を保存してもよろしいですか？"
             End Get
         End Property
     End Class
@@ -222,7 +222,7 @@ Partial Public Class DialogEkarteInquiryTpl
             End Property
             Friend Shared ReadOnly Property DbPrefix() As String
                 Get
-                    Return Global.W.ap.InquiryTplDbPrefix()
+                    Return "MST_INQUIRY_TPL"
                 End Get
             End Property
         End Class

@@ -192,14 +192,43 @@ Public Class SystemMasterTests
     End Sub
 
     <Fact>
-    Public Sub EkarteInquiryTemplates_LoadStopsAtItsHiddenSelect()
-        Using tpl As New ValdaVik.DialogEkarteInquiryTpl, d As New ModalDriver
-            Dim ex = FormEvents.Load(tpl)
-            Assert.IsType(Of InvalidOperationException)(ex)
-            Assert.Contains("DialogEkarteInquiryTpl_Load", ex.StackTrace)
+    Public Sub EkarteInquiryTemplates_AddEditDeleteAndSave()
+        Sql("DELETE FROM MST_INQUIRY_TPL")
+        Sql("INSERT INTO MST_INQUIRY_TPL (INQUIRY_TITLE, INIT_TEXT, INQUIRY_NO) VALUES (N'食欲', N'食欲はありますか', 1)")
+        Sql("INSERT INTO MST_INQUIRY_TPL (INQUIRY_TITLE, INIT_TEXT, INQUIRY_NO) VALUES (N'嘔吐', N'吐きましたか', 2)")
+        Dim listed As Integer = 0, shownText As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogEkarteInquiryTpl)(Sub(f)
+                                                          Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_title")
+                                                          listed = grid.Rows.Count - grid.Rows.Fixed
+                                                          shownText = Member(Of TextBox)(f, "tbx_tpl").Text
+                                                          Press(f, "btn_add_item")
+                                                          grid.Row = grid.Rows.Fixed
+                                                          Press(f, "btn_edit_item")
+                                                          ' Cancel at the first delete question keeps the row; OK at the second deletes it.
+                                                          grid.Row = grid.Rows.Fixed + 1
+                                                          d.Answers.Enqueue(DialogResult.Cancel)
+                                                          Press(f, "btn_delete_item")
+                                                          d.Answers.Enqueue(DialogResult.OK)
+                                                          Press(f, "btn_delete_item")
+                                                          d.Answers.Enqueue(DialogResult.Yes)
+                                                          Press(f, "btn_ok")
+                                                      End Sub)
+            Dim addEdit As Integer = 0
+            d.Steps(GetType(ValdaVik.DialogEkarteInquiryAddEdit)) = Sub(f)
+                                                                        addEdit += 1
+                                                                        Member(Of TextBox)(f, "tbx_title").Text = If(addEdit = 1, "下痢", "食欲(改)")
+                                                                        If addEdit = 1 Then Member(Of TextBox)(f, "tbx_tpl").Text = "便の様子は"
+                                                                        Press(f, "btn_ok")
+                                                                    End Sub
+            d.RunHandler(main, "btn_etc11_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal(2, addEdit)
+            Assert.Equal(3, d.Messages.Count)
         End Using
-        Using main As New ValdaVik.FormMain, d As New ModalDriver
-            Assert.NotNull(FormEvents.Click(main, "btn_etc11_Click"))
-        End Using
+        Assert.Equal(2, listed)
+        Assert.Equal("食欲はありますか", shownText)
+        ' The templates are written back with their order renumbered from 1.
+        Assert.Equal({"食欲(改)|食欲はありますか|1", "下痢|便の様子は|2"}, RowTexts("SELECT INQUIRY_TITLE, INIT_TEXT, INQUIRY_NO FROM MST_INQUIRY_TPL ORDER BY INQUIRY_NO"))
     End Sub
 End Class

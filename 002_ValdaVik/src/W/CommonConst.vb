@@ -112,22 +112,22 @@ Partial Friend Class CommonConst
     End Property
     Friend Shared ReadOnly Property Column_Name_ID() As String
         Get
-            Return Global.W.ap.Column_Name_ID()
+            Return "ID"
         End Get
     End Property
     Friend Shared ReadOnly Property Column_Name_INIT_TEXT() As String
         Get
-            Return Global.W.ap.Column_Name_INIT_TEXT()
+            Return "INIT_TEXT"
         End Get
     End Property
     Friend Shared ReadOnly Property Column_Name_InquiryNO() As String
         Get
-            Return Global.W.ap.Column_Name_InquiryNO()
+            Return "INQUIRY_NO"
         End Get
     End Property
     Friend Shared ReadOnly Property Column_Name_InquiryTitle() As String
         Get
-            Return Global.W.ap.Column_Name_InquiryTitle()
+            Return "INQUIRY_TITLE"
         End Get
     End Property
     Friend Shared ReadOnly Property KK001() As String
