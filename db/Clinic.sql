@@ -461,10 +461,20 @@ CREATE TABLE MST_PVNT_PRT_NEKO_KENSA_CO (
     kensa_item_name nvarchar(400) COLLATE NOCASE
 );
 
--- 電子カルテのマスタ (DialogEkarteInquiryTpl 定型文)
+-- 電子カルテのマスタ (DialogEkarteInquiryTpl 定型文; DialogEkartePrescriptionFile が書き出す処方単位・処方分類)
 CREATE TABLE MST_INQUIRY_TPL (
     ID int IDENTITY(1,1) PRIMARY KEY,
     INQUIRY_TITLE nvarchar(100) COLLATE NOCASE,
     INIT_TEXT nvarchar(2000) COLLATE NOCASE,
     INQUIRY_NO int
+);
+
+CREATE TABLE processing_med_type (
+    bunrui_code nvarchar(10) COLLATE NOCASE,
+    bunrui_name nvarchar(100) COLLATE NOCASE
+);
+
+CREATE TABLE processing_grp (
+    bunrui_code nvarchar(10) COLLATE NOCASE,
+    bunrui_name nvarchar(100) COLLATE NOCASE
 );

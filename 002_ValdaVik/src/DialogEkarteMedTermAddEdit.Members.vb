@@ -1,6 +1,5 @@
 ' DialogEkarteMedTermAddEdit: the handlers its constructors wire and the names it uses.
-' Column names and texts are the hidden table W.ap (the term columns are the ones FormEkarteMedicalTerm
-' reads); fees come from W.ad.MST_RYOKIN.
+' The term columns are those of the table FormEkarteMedicalTerm hands in; fees come from W.ad.MST_RYOKIN.
 Partial Public Class DialogEkarteMedTermAddEdit
 
     ''' <summary>
@@ -62,72 +61,72 @@ Partial Public Class DialogEkarteMedTermAddEdit
 
     Friend Shared ReadOnly Property ITEM_ID() As String
         Get
-            Return Global.W.ap.cbz
+            Return "item_id"
         End Get
     End Property
     Friend Shared ReadOnly Property ITEM_ORDER() As String
         Get
-            Return Global.W.ap.ccd
+            Return "item_order"
         End Get
     End Property
     Friend Shared ReadOnly Property CATEGORY_LARGE_ID() As String
         Get
-            Return Global.W.ap.MedTermCategoryLargeId()
+            Return "category_large_id"
         End Get
     End Property
     Friend Shared ReadOnly Property CATEGORY_MID_ID() As String
         Get
-            Return Global.W.ap.cae
+            Return "category_mid_id"
         End Get
     End Property
     Friend Shared ReadOnly Property ITEM_NAME() As String
         Get
-            Return Global.W.ap.ccb
+            Return "item_name"
         End Get
     End Property
     Friend Shared ReadOnly Property RYOKIN_NO() As String
         Get
-            Return Global.W.ap.bfz
+            Return "ryokin_no"
         End Get
     End Property
     Friend Shared ReadOnly Property SAME_DAY() As String
         Get
-            Return Global.W.ap.cci
+            Return "same_day"
         End Get
     End Property
     Friend Shared ReadOnly Property ADD_LBL() As String
         Get
-            Return Global.W.ap.MedTermAddLbl()
+            Return "の追加"
         End Get
     End Property
     Friend Shared ReadOnly Property EDIT_LBL() As String
         Get
-            Return Global.W.ap.MedTermEditLbl()
+            Return "の編集"
         End Get
     End Property
     Friend Shared ReadOnly Property SMER_LBL() As String
         Get
-            Return Global.W.ap.MedTermSmerLbl()
+            Return "同日1回のみ："
         End Get
     End Property
     Friend Shared ReadOnly Property MSG_NO_NAME() As String
         Get
-            Return Global.W.ap.MedTermMsgNoName()
+            Return "名称を入力してください。"
         End Get
     End Property
     Friend Shared ReadOnly Property MST_RYOKIN_NO() As String
         Get
-            Return Global.W.ap.MstRyokinRyokinNo()
+            Return "ryokin_no"
         End Get
     End Property
     Friend Shared ReadOnly Property MST_RYOKIN_NAME() As String
         Get
-            Return Global.W.ap.MstRyokinRyokinName()
+            Return "ryokin_name"
         End Get
     End Property
     Friend Shared ReadOnly Property MST_RYOKIN_PRICE() As String
         Get
-            Return Global.W.ap.MstRyokinPrice()
+            Return "unitprice"
         End Get
     End Property
 

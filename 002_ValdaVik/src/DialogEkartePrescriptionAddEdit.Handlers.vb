@@ -47,13 +47,13 @@ Partial Public Class DialogEkartePrescriptionAddEdit
         If Not IsNumeric(tbx_ryokin_no.Text) Then Exit Sub
         Try
             Dim dt As New DataTable
-            Using sda As New SqlClient.SqlDataAdapter(Global.W.ad.SELECT_ & Global.W.ad.MST_RYOKIN & " WHERE " & Global.W.ap.MstRyokinRyokinNo & " = @no", Global.W.ad.W)
+            Using sda As New SqlClient.SqlDataAdapter(Global.W.ad.SELECT_ & Global.W.ad.MST_RYOKIN & " WHERE ryokin_no = @no", Global.W.ad.W)
                 sda.SelectCommand.Parameters.AddWithValue("@no", tbx_ryokin_no.Text)
                 sda.Fill(dt)
             End Using
             If dt.Rows.Count > 0 Then
-                lbl_ryokin_name.Text = CStr(dt.Rows(0)(Global.W.ap.MstRyokinRyokinName))
-                lbl_ryokin_price.Text = CStr(dt.Rows(0)(Global.W.ap.MstRyokinPrice))
+                lbl_ryokin_name.Text = CStr(dt.Rows(0)("ryokin_name"))
+                lbl_ryokin_price.Text = CStr(dt.Rows(0)("unitprice"))
             End If
         Catch ex As Exception
         End Try

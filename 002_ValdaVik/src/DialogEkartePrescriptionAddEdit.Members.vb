@@ -1,6 +1,6 @@
 ' DialogEkartePrescriptionAddEdit: the members its pieces call: the designer container, the combo and list
 ' helpers, the numbered messages, the string helpers and the column descriptions.
-' Column names and texts are the hidden table W.ap; numbered messages are read from its store.
+' Numbered messages are read from the store of the hidden table W.ap.
 Partial Public Class DialogEkartePrescriptionAddEdit
 
     ''' <summary>デザイナのコンテナ (Λ.vno が破棄する)</summary>
@@ -59,7 +59,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     End Function
 
     Private Function mf_get_caption() As String
-        Return Global.W.ap.PrescriptionCaption()
+        Return "処方"
     End Function
 
     Private Function mf_reconst(ByVal format As String, ByVal ParamArray args() As Object) As String
@@ -153,40 +153,40 @@ Partial Public Class DialogEkartePrescriptionAddEdit
         End Sub
     End Class
 
-    ' NMEPP: 列名 (隠し文字列表 W.ap)
+    ' NMEPP: 処方マスタの列名
     Private NotInheritable Class NMEPP
-        Friend Shared ReadOnly ADMIN_AMOUNT As New PxColumn(Global.W.ap.NMEPP_ADMIN_AMOUNT())
-        Friend Shared ReadOnly DB_NO As New PxColumn(Global.W.ap.NMEPP_DB_NO())
-        Friend Shared ReadOnly EFFICACY_TYPE As New PxColumn(Global.W.ap.NMEPP_EFFICACY_TYPE())
-        Friend Shared ReadOnly JUCHUBANGO As New PxColumn(Global.W.ap.NMEPP_JUCHUBANGO())
-        Friend Shared ReadOnly JUCHUMEISAI_NUMBER As New PxColumn(Global.W.ap.NMEPP_JUCHUMEISAI_NUMBER())
-        Friend Shared ReadOnly MEDICINE_CODE As New PxColumn(Global.W.ap.NMEPP_MEDICINE_CODE())
-        Friend Shared ReadOnly MEDICINE_NAME As New PxColumn(Global.W.ap.NMEPP_MEDICINE_NAME())
-        Friend Shared ReadOnly MEDICINE_TYPE As New PxColumn(Global.W.ap.NMEPP_MEDICINE_TYPE())
-        Friend Shared ReadOnly PS_NO As New PxColumn(Global.W.ap.NMEPP_PS_NO())
-        Friend Shared ReadOnly TOKUREI_RYOUKIN_NO As New PxColumn(Global.W.ap.NMEPP_TOKUREI_RYOUKIN_NO())
-        Friend Shared ReadOnly TREAT_EFFECT As New PxColumn(Global.W.ap.NMEPP_TREAT_EFFECT())
-        Friend Shared ReadOnly TREAT_METHOD As New PxColumn(Global.W.ap.NMEPP_TREAT_METHOD())
-        Friend Shared ReadOnly TREAT_PART As New PxColumn(Global.W.ap.NMEPP_TREAT_PART())
-        Friend Shared ReadOnly URL As New PxColumn(Global.W.ap.NMEPP_URL())
+        Friend Shared ReadOnly ADMIN_AMOUNT As New PxColumn("admin_amount")
+        Friend Shared ReadOnly DB_NO As New PxColumn("db_no")
+        Friend Shared ReadOnly EFFICACY_TYPE As New PxColumn("efficacy_type")
+        Friend Shared ReadOnly JUCHUBANGO As New PxColumn("juchubango")
+        Friend Shared ReadOnly JUCHUMEISAI_NUMBER As New PxColumn("juchumeisai_number")
+        Friend Shared ReadOnly MEDICINE_CODE As New PxColumn("medicine_code")
+        Friend Shared ReadOnly MEDICINE_NAME As New PxColumn("medicine_name")
+        Friend Shared ReadOnly MEDICINE_TYPE As New PxColumn("medicine_type")
+        Friend Shared ReadOnly PS_NO As New PxColumn("ps_no")
+        Friend Shared ReadOnly TOKUREI_RYOUKIN_NO As New PxColumn("tokurei_ryoukin_no")
+        Friend Shared ReadOnly TREAT_EFFECT As New PxColumn("treat_effect")
+        Friend Shared ReadOnly TREAT_METHOD As New PxColumn("treat_method")
+        Friend Shared ReadOnly TREAT_PART As New PxColumn("treat_part")
+        Friend Shared ReadOnly URL As New PxColumn("url")
     End Class
 
-    ' NMLBG: 列名 (隠し文字列表 W.ap)
+    ' NMLBG: 処方分類・薬種区分の列名
     Private NotInheritable Class NMLBG
-        Friend Shared ReadOnly BUNRUIKOMOKU_BUNRUI_KUBUN As New PxColumn(Global.W.ap.NMLBG_BUNRUIKOMOKU_BUNRUI_KUBUN())
-        Friend Shared ReadOnly BUNRUI_CODE As New PxColumn(Global.W.ap.NMLBG_BUNRUI_CODE())
-        Friend Shared ReadOnly BUNRUI_NAME As New PxColumn(Global.W.ap.NMLBG_BUNRUI_NAME())
-        Friend Shared ReadOnly DISP_RANGE As New PxColumn(Global.W.ap.NMLBG_DISP_RANGE())
+        Friend Shared ReadOnly BUNRUIKOMOKU_BUNRUI_KUBUN As New PxColumn("bunruikomoku_bunrui_kubun")
+        Friend Shared ReadOnly BUNRUI_CODE As New PxColumn("bunrui_code")
+        Friend Shared ReadOnly BUNRUI_NAME As New PxColumn("bunrui_name")
+        Friend Shared ReadOnly DISP_RANGE As New PxColumn("disp_range")
     End Class
     Private NotInheritable Class Common_ProcessData
         Friend Shared ReadOnly Property CONS_FORM_TITLE_POSTFIX_ADD() As String
             Get
-                Return Global.W.ap.CONS_FORM_TITLE_POSTFIX_ADD()
+                Return "処方の追加"
             End Get
         End Property
         Friend Shared ReadOnly Property CONS_FORM_TITLE_POSTFIX_EDIT() As String
             Get
-                Return Global.W.ap.CONS_FORM_TITLE_POSTFIX_EDIT()
+                Return "処方の編集"
             End Get
         End Property
     End Class
@@ -194,44 +194,44 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     Private NotInheritable Class DefineConst
         Friend Shared ReadOnly Property COLUMNNAME_PS_GEN_NAME() As String
             Get
-                Return Global.W.ap.COLUMNNAME_PS_GEN_NAME()
+                Return "ps_gen_name"
             End Get
         End Property
         Friend Shared ReadOnly Property COLUMNNAME_RYOKIN_MED_TYPE() As String
             Get
-                Return Global.W.ap.COLUMNNAME_RYOKIN_MED_TYPE()
+                Return "med_type"
             End Get
         End Property
         Friend Shared ReadOnly Property COLUMNNAME_RYOKIN_MED_TYPE_GRP() As String
             Get
-                Return Global.W.ap.COLUMNNAME_RYOKIN_MED_TYPE_GRP()
+                Return "med_type_grp"
             End Get
         End Property
         Friend Shared ReadOnly Property STR_MED_TYPE_OTHER() As String
             Get
-                Return Global.W.ap.STR_MED_TYPE_OTHER()
+                Return "00"
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property StringMsgWarn0038() As String
         Get
-            Return Global.W.ap.StringMsgWarn0038()
+            Return "この処方番号の分類項目・薬種区分は使えません。"
         End Get
     End Property
     Private Shared ReadOnly Property StringMsgWarn0039() As String
         Get
-            Return Global.W.ap.StringMsgWarn0039()
+            Return "分類項目と薬種区分を選び直してください。"
         End Get
     End Property
     Private Shared ReadOnly Property MSG_TITLE_WARNING() As String
         Get
-            Return Global.W.ap.MSG_TITLE_WARNING()
+            Return "警告"
         End Get
     End Property
     Private Shared ReadOnly Property symSQL_eq() As String
         Get
-            Return Global.W.ap.symSQL_eq()
+            Return ""
         End Get
     End Property
 

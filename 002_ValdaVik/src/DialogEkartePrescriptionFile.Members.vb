@@ -1,5 +1,5 @@
 ' DialogEkartePrescriptionFile: the results FormEkartePrescription reads, the import/export steps its pieces call,
-' and the texts, column names and filters they use (the hidden table W.ap).
+' and the texts, column names and filters they use (numbered texts and mangled names read the hidden table W.ap).
 Partial Class DialogEkartePrescriptionFile
 
     ''' <summary>単位リスト (インポートで更新される)</summary>
@@ -495,17 +495,17 @@ Partial Class DialogEkartePrescriptionFile
     Private NotInheritable Class TextAttribute
         Friend Shared ReadOnly Property ExportFileName() As String
             Get
-                Return Global.W.ap.EkPsFileText1()
+                Return "処方マスタ.xlsx"
             End Get
         End Property
         Friend Shared ReadOnly Property ReportLF() As String
             Get
-                Return Global.W.ap.EkPsFileText2()
+                Return vbCrLf
             End Get
         End Property
         Friend Shared ReadOnly Property edoExportError() As String
             Get
-                Return Global.W.ap.EkPsFileText3()
+                Return "エクスポート"
             End Get
         End Property
         Friend Shared ReadOnly Property edoІmportCompleted() As String
@@ -684,19 +684,19 @@ Partial Class DialogEkartePrescriptionFile
         End Property
         Friend Shared ReadOnly Property spread_name() As String
             Get
-                Return Global.W.ap.DivGroup_Name()
+                Return "bunrui_name"
             End Get
         End Property
     End Class
     Private NotInheritable Class PsUnit
         Friend Shared ReadOnly Property UnitCode() As String
             Get
-                Return Global.W.ap.PsUnit_UnitCode()
+                Return "bunrui_code"
             End Get
         End Property
         Friend Shared ReadOnly Property UnitName() As String
             Get
-                Return Global.W.ap.PsUnit_UnitName()
+                Return "bunrui_name"
             End Get
         End Property
     End Class
@@ -716,32 +716,32 @@ Partial Class DialogEkartePrescriptionFile
     End Class
     Friend Shared ReadOnly Property y_kmcd() As String
         Get
-            Return Global.W.ap.EkPsFile_y_kmcd()
+            Return "kmcd"
         End Get
     End Property
     Friend Shared ReadOnly Property y_sdate1() As String
         Get
-            Return Global.W.ap.EkPsFile_y_sdate1()
+            Return "sdate1"
         End Get
     End Property
     Friend Shared ReadOnly Property y_sdate2() As String
         Get
-            Return Global.W.ap.EkPsFile_y_sdate2()
+            Return "sdate2"
         End Get
     End Property
     Friend Shared ReadOnly Property y_sdate3() As String
         Get
-            Return Global.W.ap.EkPsFile_y_sdate3()
+            Return "sdate3"
         End Get
     End Property
     Friend Shared ReadOnly Property y_sdate4() As String
         Get
-            Return Global.W.ap.EkPsFile_y_sdate4()
+            Return "sdate4"
         End Get
     End Property
     Friend Shared ReadOnly Property y_dsgmcd() As String
         Get
-            Return Global.W.ap.EkPsFile_y_dsgmcd()
+            Return "dsgmcd"
         End Get
     End Property
     Friend Shared ReadOnly Property gsDefaultFontName() As String

@@ -1,28 +1,28 @@
-' DialogEkartePsGrpTypeEdit: the initial display and the names its pieces use. Field names and filters are the hidden table W.ap.
+' DialogEkartePsGrpTypeEdit: the initial display and the names its pieces use. Field names and filters are those of the tables it edits.
 Partial Public Class DialogEkartePsGrpTypeEdit
     Friend Shared ReadOnly Property PsGrpKeyFieldName() As String
         Get
-            Return Global.W.ap.PsGrpKeyField()
+            Return "bunrui_code = '"
         End Get
     End Property
     Friend Shared ReadOnly Property FilterSuffixText() As String
         Get
-            Return Global.W.ap.PsGrpFilterSuffix()
+            Return "'"
         End Get
     End Property
     Friend Shared ReadOnly Property PsGrpValueFieldName() As String
         Get
-            Return Global.W.ap.PsGrpValueField()
+            Return "bunrui_name"
         End Get
     End Property
     Friend Shared ReadOnly Property MedTypeKeyFieldName() As String
         Get
-            Return Global.W.ap.MedTypeKeyField()
+            Return "bunrui_code = '"
         End Get
     End Property
     Friend Shared ReadOnly Property MedTypeValueFieldName() As String
         Get
-            Return Global.W.ap.MedTypeValueField()
+            Return "bunrui_name"
         End Get
     End Property
     ''' <summary>

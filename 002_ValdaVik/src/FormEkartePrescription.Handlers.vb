@@ -1,5 +1,5 @@
 ' FormEkartePrescription: the save handlers its constructor wires and the flag FormMain reads.
-' Texts are the hidden table W.ap; the list is written back to the table it was read from.
+' Texts are written here; the list is written back to the table it was read from.
 Partial Public Class FormEkartePrescription
 
     ''' <summary>
@@ -16,7 +16,7 @@ Partial Public Class FormEkartePrescription
     ''' </summary>
     Private Sub btn_commit_Click(sender As Object, e As EventArgs)
         W.W.EraseNotice()
-        If MessageBox.Show(W.ap.EkPsCommitConfirm, My.Resources.INI_NOTICE, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
+        If MessageBox.Show("登録してもよろしいですか？", My.Resources.INI_NOTICE, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
             If Me.SavePsData(True) Then
                 Me.ap_return_to_previous_form = False
                 Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -30,7 +30,7 @@ Partial Public Class FormEkartePrescription
     ''' </summary>
     Private Sub btn_save_temp_Click(sender As Object, e As EventArgs)
         W.W.EraseNotice()
-        If MessageBox.Show(W.ap.EkPsSaveTempConfirm, My.Resources.INI_NOTICE, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
+        If MessageBox.Show("一時保存してもよろしいですか？", My.Resources.INI_NOTICE, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
             If Me.SavePsData(False) Then
                 Me.ap_return_to_previous_form = True
                 Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -81,7 +81,7 @@ Partial Public Class FormEkartePrescription
             Me.an_data_changed = False
             Return True
         Catch ex As Exception
-            MessageBox.Show(W.ap.EkPsSaveError & ex.Message, My.Resources.INI_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show("保存に失敗しました。" & ex.Message, My.Resources.INI_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return False
         End Try
     End Function

@@ -164,7 +164,7 @@ Public Class SystemMasterTests
     End Sub
 
     <Fact>
-    Public Sub EkartePrescription_ListStopsAtItsHiddenTables_AddDialogAtItsHiddenColumns()
+    Public Sub EkartePrescription_ListStopsAtItsHiddenTables_AddDialogTakesTwoEntries()
         Using list As New ValdaVik.FormEkartePrescription, d As New ModalDriver
             ' GetInitData reads hidden tables (W.ad.T/Z/h) and swallows the failure, so Shown
             ' finds no columns to sort the list by. (Load and Shown are raised as ShowDialog
@@ -178,17 +178,38 @@ Public Class SystemMasterTests
             Assert.Null(FormEvents.Click(list, "btn_file_io_Click"))
             Assert.Contains("DialogEkartePrescriptionFile", d.Seen)
         End Using
+        ' The add dialog on lists with the prescription master's columns (the ones the hidden
+        ' table would hold): the group and medicine type combos make the number's prefix.
         Dim prescriptions As New DataTable
-        Using dlg As New ValdaVik.DialogEkartePrescriptionAddEdit(prescriptions, New DataTable, New DataTable), d As New ModalDriver
-            dlg.Show()
-            Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
-            Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
-            Assert.Equal("", Member(Of Label)(dlg, "lbl_ryokin_name").Text)
-            Dim ex = FormEvents.Click(dlg, "btn_ok_Click")
-            Assert.IsType(Of ArgumentNullException)(ex)
-            Assert.Equal(DialogResult.None, dlg.DialogResult)
-        End Using
-        Assert.Equal(0, prescriptions.Rows.Count)
+        For Each name In {"ps_no", "medicine_code", "juchumeisai_number", "medicine_name", "medicine_type", "efficacy_type", "treat_method", "treat_part", "treat_effect", "admin_amount", "db_no", "url", "tokurei_ryoukin_no"}
+            prescriptions.Columns.Add(name)
+        Next
+        Dim groups As New DataTable
+        For Each name In {"bunrui_code", "bunrui_name", "bunruikomoku_bunrui_kubun", "disp_range"}
+            groups.Columns.Add(name)
+        Next
+        Dim types As DataTable = groups.Clone()
+        groups.Rows.Add("01", "内服", "01", "1")
+        types.Rows.Add("02", "錠剤", "02", "1")
+        For Each entry In {"アモキシシリン", "セファレキシン"}
+            Using dlg As New ValdaVik.DialogEkartePrescriptionAddEdit(prescriptions, groups, types), d As New ModalDriver
+                dlg.Show()
+                Assert.Equal("0102", Member(Of Label)(dlg, "lbl_ps_no_prefix").Text)
+                Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
+                Member(Of TextBox)(dlg, "tbx_medicine_name").Text = entry
+                Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
+                Assert.Null(FormEvents.Click(dlg, "btn_ok_Click"))
+                If entry = "セファレキシン" Then
+                    ' The second entry first took the number of the first: the warning shows and nothing is added.
+                    Assert.True(Member(Of Label)(dlg, "lbl_warn_dupe").Visible)
+                    Assert.Equal(DialogResult.None, dlg.DialogResult)
+                    Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "002"
+                    Assert.Null(FormEvents.Click(dlg, "btn_ok_Click"))
+                End If
+                Assert.Equal(DialogResult.OK, dlg.DialogResult)
+            End Using
+        Next
+        Assert.Equal({"0102001|アモキシシリン|12", "0102002|セファレキシン|12"}, prescriptions.Rows.Cast(Of DataRow)().Select(Function(r) r("ps_no") & "|" & r("medicine_name") & "|" & r("tokurei_ryoukin_no")).ToArray())
     End Sub
 
     <Fact>

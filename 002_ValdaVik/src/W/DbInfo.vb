@@ -1,5 +1,5 @@
 ' W.DbInfo: connection and database names under another name (DialogEkartePrescriptionFile).
-' The connection is W.ad.W; the database names of the prescription masters are the hidden table W.ap.
+' The connection is W.ad.W; the prescription masters' unit and group tables are in the same database.
 Namespace Global.W
     Partial Friend NotInheritable Class DbInfo
         Friend Shared ReadOnly Property ConnectionString() As String
@@ -9,12 +9,12 @@ Namespace Global.W
         End Property
         Friend Shared ReadOnly Property MedTypeDbName() As String
             Get
-                Return ap.DbInfo_MedTypeDbName()
+                Return "Clinic"
             End Get
         End Property
         Friend Shared ReadOnly Property GroupDbName() As String
             Get
-                Return ap.DbInfo_GroupDbName()
+                Return "Clinic"
             End Get
         End Property
     End Class
