@@ -1,13 +1,13 @@
-' ColName: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' ColName: the column names of the blood evaluation settings (DialogBloodEvalDefSetting).
 Partial Friend Class ColName
     Friend Shared ReadOnly Property evaluation() As String
         Get
-            Return Global.W.ap.evaluation()
+            Return "evaluation"
         End Get
     End Property
     Friend Shared ReadOnly Property is_eval_used() As String
         Get
-            Return Global.W.ap.is_eval_used()
+            Return "is_eval_used"
         End Get
     End Property
 End Class

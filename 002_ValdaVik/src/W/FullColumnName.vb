@@ -1,4 +1,4 @@
-' FullColumnName: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' FullColumnName: the column list pieces of the blood exam items' insert (FormKensaItems); AM and PM read the hidden table W.ap.
 Partial Friend Class FullColumnName
     Friend Shared ReadOnly Property AM() As String
         Get
@@ -7,102 +7,102 @@ Partial Friend Class FullColumnName
     End Property
     Friend Shared ReadOnly Property BIKOU() As String
         Get
-            Return Global.W.ap.BIKOU()
+            Return ", BIKOU"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_BIKOU_1() As String
         Get
-            Return Global.W.ap.BINARY_BIKOU_1()
+            Return ", BINARY_BIKOU_1"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_BIKOU_2() As String
         Get
-            Return Global.W.ap.BINARY_BIKOU_2()
+            Return ", BINARY_BIKOU_2"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_BIKOU_3() As String
         Get
-            Return Global.W.ap.BINARY_BIKOU_3()
+            Return ", BINARY_BIKOU_3"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_CHUUSIKI() As String
         Get
-            Return Global.W.ap.BINARY_CHUUSIKI()
+            Return ", BINARY_CHUUSIKI"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_KEN_CD() As String
         Get
-            Return Global.W.ap.BINARY_KEN_CD()
+            Return ", BINARY_KEN_CD"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_KEN_TANI() As String
         Get
-            Return Global.W.ap.BINARY_KEN_TANI()
+            Return ", BINARY_KEN_TANI"
         End Get
     End Property
     Friend Shared ReadOnly Property BINARY_OLD_YOUKETSU() As String
         Get
-            Return Global.W.ap.BINARY_OLD_YOUKETSU()
+            Return ", BINARY_OLD_YOUKETSU"
         End Get
     End Property
     Friend Shared ReadOnly Property C_CODE_KBN() As String
         Get
-            Return Global.W.ap.C_CODE_KBN()
+            Return ", C_CODE_KBN"
         End Get
     End Property
     Friend Shared ReadOnly Property C_HAN_EXT() As String
         Get
-            Return Global.W.ap.C_HAN_EXT()
+            Return ", C_HAN_EXT"
         End Get
     End Property
     Friend Shared ReadOnly Property CHOKUZENNOMIKETSU() As String
         Get
-            Return Global.W.ap.CHOKUZENNOMIKETSU()
+            Return ", CHOKUZENNOMIKETSU"
         End Get
     End Property
     Friend Shared ReadOnly Property FROM_VALUE() As String
         Get
-            Return Global.W.ap.FROM_VALUE()
+            Return ", FROM_VALUE"
         End Get
     End Property
     Friend Shared ReadOnly Property IS_ODS_ITEM() As String
         Get
-            Return Global.W.ap.IS_ODS_ITEM()
+            Return ", IS_ODS_ITEM"
         End Get
     End Property
     Friend Shared ReadOnly Property IS_SHISEIKETSU() As String
         Get
-            Return Global.W.ap.IS_SHISEIKETSU()
+            Return ", IS_SHISEIKETSU"
         End Get
     End Property
     Friend Shared ReadOnly Property MEMO_1() As String
         Get
-            Return Global.W.ap.MEMO_1()
+            Return ", MEMO_1"
         End Get
     End Property
     Friend Shared ReadOnly Property MEMO_2() As String
         Get
-            Return Global.W.ap.MEMO_2()
+            Return ", MEMO_2"
         End Get
     End Property
     Friend Shared ReadOnly Property MEMO_3() As String
         Get
-            Return Global.W.ap.MEMO_3()
+            Return ", MEMO_3"
         End Get
     End Property
     Friend Shared ReadOnly Property N_KEN_GRP_CD() As String
         Get
-            Return Global.W.ap.N_KEN_GRP_CD()
+            Return ", N_KEN_GRP_CD"
         End Get
     End Property
     Friend Shared ReadOnly Property NAME() As String
         Get
-            Return Global.W.ap.NAME()
+            Return ", NAME"
         End Get
     End Property
     Friend Shared ReadOnly Property NAME_LONG() As String
         Get
-            Return Global.W.ap.NAME_LONG()
+            Return ", NAME_LONG"
         End Get
     End Property
     Friend Shared ReadOnly Property PM() As String
@@ -112,32 +112,32 @@ Partial Friend Class FullColumnName
     End Property
     Friend Shared ReadOnly Property RYOYAKIKAN_KETA_SURYORYOKUHANI() As String
         Get
-            Return Global.W.ap.RYOYAKIKAN_KETA_SURYORYOKUHANI()
+            Return ", RYOYAKIKAN_KETA_SURYORYOKUHANI"
         End Get
     End Property
     Friend Shared ReadOnly Property SHORT_NAME() As String
         Get
-            Return Global.W.ap.SHORT_NAME()
+            Return ", SHORT_NAME"
         End Get
     End Property
     Friend Shared ReadOnly Property TO_VALUE() As String
         Get
-            Return Global.W.ap.TO_VALUE()
+            Return ", TO_VALUE"
         End Get
     End Property
     Friend Shared ReadOnly Property TOKUTEI_SHINDAN_KENDIAI() As String
         Get
-            Return Global.W.ap.TOKUTEI_SHINDAN_KENDIAI()
+            Return ", TOKUTEI_SHINDAN_KENDIAI"
         End Get
     End Property
     Friend Shared ReadOnly Property UNIT() As String
         Get
-            Return Global.W.ap.UNIT()
+            Return ", UNIT"
         End Get
     End Property
     Friend Shared ReadOnly Property YUKOKETA_SURYORYOKUHANI() As String
         Get
-            Return Global.W.ap.YUKOKETA_SURYORYOKUHANI()
+            Return ", YUKOKETA_SURYORYOKUHANI"
         End Get
     End Property
 End Class

@@ -1,36 +1,36 @@
-' Resources.pcm4091 (DialogPvntFilariaAddEdit): the hidden string table W.ap under another name;
-' as is Resources.Resource1 (its check box caption); each member reads W.ap's entry.
+' Resources.pcm4091 (DialogPvntFilariaAddEdit): the filaria rows' column names and the dialog's captions; the
+' numbered labels and list items read the hidden table W.ap. Resources.Resource1 holds its check box caption.
 Namespace Global.Resources
 
     Friend NotInheritable Class pcm4091
         Friend Shared ReadOnly Property injhdr_id() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_id()
+                Return "injhdr_id"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_disp_order() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_disp_order()
+                Return "injhdr_disp_order"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_kind() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_kind()
+                Return "injhdr_kind"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_no_visit() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_no_visit()
+                Return "injhdr_no_visit"
             End Get
         End Property
         Friend Shared ReadOnly Property DialogPvntFilariaAddEdit() As String
             Get
-                Return Global.W.ap.pcm4091_DialogPvntFilariaAddEdit()
+                Return "DialogPvntFilariaAddEdit"
             End Get
         End Property
         Friend Shared ReadOnly Property DialogPvntFilariaEditToolbox() As String
             Get
-                Return Global.W.ap.pcm4091_DialogPvntFilariaEditToolbox()
+                Return "フィラリア予防薬の変更"
             End Get
         End Property
         Friend Shared ReadOnly Property Label2() As String
@@ -65,57 +65,57 @@ Namespace Global.Resources
         End Property
         Friend Shared ReadOnly Property Title() As String
             Get
-                Return Global.W.ap.pcm4091_Title()
+                Return "フィラリア予防薬"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_alter() As String
             Get
-                Return Global.W.ap.pcm4091_btn_alter()
+                Return "変更"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_cancel() As String
             Get
-                Return Global.W.ap.pcm4091_btn_cancel()
+                Return "キャンセル"
             End Get
         End Property
         Friend Shared ReadOnly Property btn_ok() As String
             Get
-                Return Global.W.ap.pcm4091_btn_ok()
+                Return "登録"
             End Get
         End Property
         Friend Shared ReadOnly Property cbbx_interval8() As String
             Get
-                Return Global.W.ap.pcm4091_cbbx_interval8()
+                Return "12ヶ月"
             End Get
         End Property
         Friend Shared ReadOnly Property gbx_next_date() As String
             Get
-                Return Global.W.ap.pcm4091_gbx_next_date()
+                Return "次回予定日"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_dagname() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_dagname()
+                Return "injhdr_dagname"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_injectflg() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_injectflg()
+                Return "injhdr_injectflg"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_intervals() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_intervals()
+                Return "injhdr_intervals"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_nextday_type() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_nextday_type()
+                Return "injhdr_nextday_type"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_rcode() As String
             Get
-                Return Global.W.ap.pcm4091_injhdr_rcode()
+                Return "injhdr_rcode"
             End Get
         End Property
         Friend Shared ReadOnly Property item1() As String
@@ -160,42 +160,42 @@ Namespace Global.Resources
         End Property
         Friend Shared ReadOnly Property lbl_not_instinct() As String
             Get
-                Return Global.W.ap.pcm4091_lbl_not_instinct()
+                Return "※次回予約日は来院時に決めます"
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_petkind_name() As String
             Get
-                Return Global.W.ap.pcm4091_lbl_petkind_name()
+                Return "動物種"
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_ryokin_name() As String
             Get
-                Return Global.W.ap.pcm4091_lbl_ryokin_name()
+                Return ""
             End Get
         End Property
         Friend Shared ReadOnly Property lbl_ryokin_price() As String
             Get
-                Return Global.W.ap.pcm4091_lbl_ryokin_price()
+                Return ""
             End Get
         End Property
         Friend Shared ReadOnly Property rbtn_appoint() As String
             Get
-                Return Global.W.ap.pcm4091_rbtn_appoint()
+                Return "次回予約"
             End Get
         End Property
         Friend Shared ReadOnly Property rbtn_interval() As String
             Get
-                Return Global.W.ap.pcm4091_rbtn_interval()
+                Return "周期"
             End Get
         End Property
         Friend Shared ReadOnly Property rbtn_recommed() As String
             Get
-                Return Global.W.ap.pcm4091_rbtn_recommed()
+                Return "推奨"
             End Get
         End Property
         Friend Shared ReadOnly Property rbtn_select() As String
             Get
-                Return Global.W.ap.pcm4091_rbtn_select()
+                Return "選択"
             End Get
         End Property
     End Class
@@ -203,7 +203,7 @@ Namespace Global.Resources
     Friend NotInheritable Class Resource1
         Friend Shared ReadOnly Property CheckBoxInject() As String
             Get
-                Return Global.W.ap.Resource1_CheckBoxInject()
+                Return "注射"
             End Get
         End Property
     End Class

@@ -1,8 +1,8 @@
-' SqlText: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' SqlText: the pieces of the blood exam items' insert (FormKensaItems); the numbered fields and columns read the hidden table W.ap.
 Partial Friend Class SqlText
     Friend Shared ReadOnly Property InsertClauseFormat() As String
         Get
-            Return Global.W.ap.InsertClauseFormat()
+            Return "INSERT INTO {0} ("
         End Get
     End Property
     Friend Shared ReadOnly Property InsertColumn01() As String
@@ -147,7 +147,7 @@ Partial Friend Class SqlText
     End Property
     Friend Shared ReadOnly Property IntegerValueFormat() As String
         Get
-            Return Global.W.ap.IntegerValueFormat()
+            Return ", {0})"
         End Get
     End Property
     Friend Shared ReadOnly Property ItemField01() As String
@@ -292,22 +292,22 @@ Partial Friend Class SqlText
     End Property
     Friend Shared ReadOnly Property NextValueMark() As String
         Get
-            Return Global.W.ap.NextValueMark()
+            Return ", N'"
         End Get
     End Property
     Friend Shared ReadOnly Property StatementEnd() As String
         Get
-            Return Global.W.ap.StatementEnd()
+            Return ";"
         End Get
     End Property
     Friend Shared ReadOnly Property ValueMark() As String
         Get
-            Return Global.W.ap.ValueMark()
+            Return "'"
         End Get
     End Property
     Friend Shared ReadOnly Property ValuesClause() As String
         Get
-            Return Global.W.ap.ValuesClause()
+            Return ") VALUES ("
         End Get
     End Property
 End Class
