@@ -13,21 +13,21 @@ Namespace Global.W
         End Property
     End Class
 
-    ' AnicomMsg: the hidden string table W.ap under another name; each member reads W.ap's entry.
+    ' AnicomMsg: the notices FormIns shows after registering a plan.
     Friend NotInheritable Class AnicomMsg
         Friend Shared ReadOnly Property REGIST_COMPLETE_FOR_DOG_AND_CAT() As String
             Get
-                Return ap.REGIST_COMPLETE_FOR_DOG_AND_CAT()
+                Return "犬・猫の保険プランを登録しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property REGIST_COMPLETE_FOR_IPET() As String
             Get
-                Return ap.REGIST_COMPLETE_FOR_IPET()
+                Return "ipetの保険プランを登録しました。"
             End Get
         End Property
         Friend Shared ReadOnly Property REGIST_COMPLETE_FOR_PET_AND_FAMILY() As String
             Get
-                Return ap.REGIST_COMPLETE_FOR_PET_AND_FAMILY()
+                Return "ペット&ファミリーの保険プランを登録しました。"
             End Get
         End Property
     End Class

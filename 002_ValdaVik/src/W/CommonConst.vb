@@ -1,113 +1,114 @@
-' CommonConst: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' CommonConst: column names, SQL pieces and texts of the lab format, hospital card, vaccine and inquiry template
+' screens; M and MS read the hidden table W.ap.
 Partial Friend Class CommonConst
     Friend Shared ReadOnly Property BTN_TEXT_EDIT() As String
         Get
-            Return Global.W.ap.BTN_TEXT_EDIT()
+            Return "変更"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_BLOOD_EXAM_ITEM_TYPE() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_BLOOD_EXAM_ITEM_TYPE()
+            Return "blood_exam_item_type"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_DEFAULT_USE_FLAG() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_DEFAULT_USE_FLAG()
+            Return "default_use_flag"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_DISP_STAT() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_DISP_STAT()
+            Return "disp_stat"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_DISPLAY_DATA_NAME() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_DISPLAY_DATA_NAME()
+            Return "kensa_disp_name"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_FORMAT_ORDER() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_FORMAT_ORDER()
+            Return "format_order"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_ID() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_ID()
+            Return "kensa_disp_id"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_MEDACE_EXAM_ITEM_CODE() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_MEDACE_EXAM_ITEM_CODE()
+            Return "medace_exam_item_code"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_MEDACE_EXAM_ITEM_LOWER() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_MEDACE_EXAM_ITEM_LOWER()
+            Return "medace_exam_item_lower"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_MEDACE_EXAM_ITEM_NAME() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_MEDACE_EXAM_ITEM_NAME()
+            Return "medace_exam_item_name"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_MEDACE_EXAM_ITEM_NAME_S() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_MEDACE_EXAM_ITEM_NAME_S()
+            Return "medace_exam_item_name_s"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_MEDACE_EXAM_ITEM_UPPER() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_MEDACE_EXAM_ITEM_UPPER()
+            Return "medace_exam_item_upper"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_MEDACE_EXAM_TESTITEM_NAME_S() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_MEDACE_EXAM_TESTITEM_NAME_S()
+            Return "medace_exam_testitem_name_s"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_KENSA_DISP_ORDER() As String
         Get
-            Return Global.W.ap.CL_KENSA_DISP_ORDER()
+            Return "disp_order"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_MST_BLOOD_EXAM_MEDACE_ITEM_CODE() As String
         Get
-            Return Global.W.ap.CL_MST_BLOOD_EXAM_MEDACE_ITEM_CODE()
+            Return "MEDACE_ITEM_CODE"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER() As String
         Get
-            Return Global.W.ap.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER()
+            Return "MEDACE_ITEM_LOWER"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_MST_BLOOD_EXAM_MEDACE_ITEM_NAME() As String
         Get
-            Return Global.W.ap.CL_MST_BLOOD_EXAM_MEDACE_ITEM_NAME()
+            Return "MEDACE_ITEM_NAME"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_MST_BLOOD_EXAM_MEDACE_ITEM_UPPER() As String
         Get
-            Return Global.W.ap.CL_MST_BLOOD_EXAM_MEDACE_ITEM_UPPER()
+            Return "MEDACE_ITEM_UPPER"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_MST_BLOOD_EXAM_ORDER_NUMERIC() As String
         Get
-            Return Global.W.ap.CL_MST_BLOOD_EXAM_ORDER_NUMERIC()
+            Return "ORDER_NUMERIC"
         End Get
     End Property
     Friend Shared ReadOnly Property CL_MST_BLOOD_EXAM_TYPE() As String
         Get
-            Return Global.W.ap.CL_MST_BLOOD_EXAM_TYPE()
+            Return "TYPE"
         End Get
     End Property
     Friend Shared ReadOnly Property CN_DB() As String
         Get
-            Return Global.W.ap.CN_DB()
+            Return Global.W.ad.W
         End Get
     End Property
     Friend Shared ReadOnly Property CO_S() As String
         Get
-            Return Global.W.ap.CO_S()
+            Return " "
         End Get
     End Property
     Friend Shared ReadOnly Property Column_Name_ID() As String
@@ -132,12 +133,12 @@ Partial Friend Class CommonConst
     End Property
     Friend Shared ReadOnly Property KK001() As String
         Get
-            Return Global.W.ap.KK001()
+            Return "を削除しますか？"
         End Get
     End Property
     Friend Shared ReadOnly Property KK004() As String
         Get
-            Return Global.W.ap.KK004()
+            Return "の確認"
         End Get
     End Property
     Friend Shared ReadOnly Property M() As String
@@ -152,47 +153,47 @@ Partial Friend Class CommonConst
     End Property
     Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM() As String
         Get
-            Return Global.W.ap.MST_BLOOD_EXAM_ITEM()
+            Return "MST_BLOOD_EXAM_ITEM"
         End Get
     End Property
     Friend Shared ReadOnly Property MST_COM_VAL_ALL() As String
         Get
-            Return Global.W.ap.MST_COM_VAL_ALL()
+            Return "all"
         End Get
     End Property
     Friend Shared ReadOnly Property MST_COM_VAL_DEFAULT() As String
         Get
-            Return Global.W.ap.MST_COM_VAL_DEFAULT()
+            Return "default"
         End Get
     End Property
     Friend Shared ReadOnly Property ORDER_BY() As String
         Get
-            Return Global.W.ap.ORDER_BY()
+            Return "ORDER BY"
         End Get
     End Property
     Friend Shared ReadOnly Property PCK6_BLD_EXAM_FRMT() As String
         Get
-            Return Global.W.ap.PCK6_BLD_EXAM_FRMT()
+            Return "PCK6"
         End Get
     End Property
     Friend Shared ReadOnly Property PCK6_BLD_TYPE_CELL() As String
         Get
-            Return Global.W.ap.PCK6_BLD_TYPE_CELL()
+            Return "CELL"
         End Get
     End Property
     Friend Shared ReadOnly Property [SELECT]() As String
         Get
-            Return Global.W.ap.[SELECT]()
+            Return "SELECT"
         End Get
     End Property
     Friend Shared ReadOnly Property Text_Samples_Add() As String
         Get
-            Return Global.W.ap.Text_Samples_Add()
+            Return "ワクチンの追加"
         End Get
     End Property
     Friend Shared ReadOnly Property Text_Samples_Edit() As String
         Get
-            Return Global.W.ap.Text_Samples_Edit()
+            Return "ワクチンの変更"
         End Get
     End Property
 End Class

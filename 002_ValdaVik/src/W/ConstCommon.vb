@@ -1,19 +1,19 @@
-' ConstCommon: captions (hidden table W.ap) and column names of DialogSpecPrtSpecCoAddEdit
+' ConstCommon: captions and column names of DialogSpecPrtSpecCoAddEdit
 
 Friend NotInheritable Class ConstCommon
     Friend Shared ReadOnly Property InsertNewRowString As String
         Get
-            Return Global.W.ap.InsertNewRowString
+            Return "新規登録"
         End Get
     End Property
     Friend Shared ReadOnly Property EditRowString As String
         Get
-            Return Global.W.ap.EditRowString
+            Return "編集"
         End Get
     End Property
     Friend Shared ReadOnly Property SaveButton As String
         Get
-            Return Global.W.ap.SaveButton
+            Return "保存"
         End Get
     End Property
     Friend Shared ReadOnly Property DBSPEC_COrdLst_Title As String

@@ -1,14 +1,14 @@
-' ConstStr: strings of DialogSpecEtcCreditCard: the hidden table W.ap under another name
+' ConstStr: strings of DialogSpecEtcCreditCard.
 
 Friend NotInheritable Class ConstStr
     Friend Shared ReadOnly Property CREDITCARD As String
         Get
-            Return Global.W.ap.CREDITCARD
+            Return "クレジットカード"
         End Get
     End Property
     Friend Shared ReadOnly Property MSG_TITLE_DEFAULT As String
         Get
-            Return Global.W.ap.MSG_TITLE_DEFAULT
+            Return "確認"
         End Get
     End Property
 End Class

@@ -1,48 +1,49 @@
-' StrRes: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' StrRes: the DM postcard's file, column, field and message texts (FormDmPostCard); the numbered columns, values,
+' fields, metafiles and script lines read the hidden table W.ap.
 Partial Friend Class StrRes
     Friend Shared ReadOnly Property AddressSeparator() As String
         Get
-            Return Global.W.ap.AddressSeparator()
+            Return " "
         End Get
     End Property
     Friend Shared ReadOnly Property ColAddress() As String
         Get
-            Return Global.W.ap.ColAddress()
+            Return "clinic_addr"
         End Get
     End Property
     Friend Shared ReadOnly Property ColLogoImageA() As String
         Get
-            Return Global.W.ap.ColLogoImageA()
+            Return "logo"
         End Get
     End Property
     Friend Shared ReadOnly Property ColLogoImageB() As String
         Get
-            Return Global.W.ap.ColLogoImageB()
+            Return "img"
         End Get
     End Property
     Friend Shared ReadOnly Property ColLogoSwitch() As String
         Get
-            Return Global.W.ap.ColLogoSwitch()
+            Return "logo_variable"
         End Get
     End Property
     Friend Shared ReadOnly Property ColPostcode() As String
         Get
-            Return Global.W.ap.ColPostcode()
+            Return "postcode"
         End Get
     End Property
     Friend Shared ReadOnly Property ColSettingImage() As String
         Get
-            Return Global.W.ap.ColSettingImage()
+            Return "dm_image"
         End Get
     End Property
     Friend Shared ReadOnly Property ColSettingText() As String
         Get
-            Return Global.W.ap.ColSettingText()
+            Return "dm_text"
         End Get
     End Property
     Friend Shared ReadOnly Property ColTel() As String
         Get
-            Return Global.W.ap.ColTel()
+            Return "clinic_tel"
         End Get
     End Property
     Friend Shared ReadOnly Property DmCol01() As String
@@ -122,7 +123,7 @@ Partial Friend Class StrRes
     End Property
     Friend Shared ReadOnly Property DmColImage() As String
         Get
-            Return Global.W.ap.DmColImage()
+            Return "DmImage"
         End Get
     End Property
     Friend Shared ReadOnly Property DmSampleText1() As String
@@ -197,32 +198,32 @@ Partial Friend Class StrRes
     End Property
     Friend Shared ReadOnly Property FldAddress1() As String
         Get
-            Return Global.W.ap.FldAddress1()
+            Return "FldAddress1"
         End Get
     End Property
     Friend Shared ReadOnly Property FldAddress2() As String
         Get
-            Return Global.W.ap.FldAddress2()
+            Return "FldAddress2"
         End Get
     End Property
     Friend Shared ReadOnly Property FldClinicAddress() As String
         Get
-            Return Global.W.ap.FldClinicAddress()
+            Return "FldClinicAddress"
         End Get
     End Property
     Friend Shared ReadOnly Property FldClinicLogo() As String
         Get
-            Return Global.W.ap.FldClinicLogo()
+            Return "FldClinicLogo"
         End Get
     End Property
     Friend Shared ReadOnly Property FldClinicTel() As String
         Get
-            Return Global.W.ap.FldClinicTel()
+            Return "FldClinicTel"
         End Get
     End Property
     Friend Shared ReadOnly Property FldDivideLine() As String
         Get
-            Return Global.W.ap.FldDivideLine()
+            Return "FldDivideLine"
         End Get
     End Property
     Friend Shared ReadOnly Property FldDm1() As String
@@ -252,27 +253,27 @@ Partial Friend Class StrRes
     End Property
     Friend Shared ReadOnly Property FldPostcodeCap() As String
         Get
-            Return Global.W.ap.FldPostcodeCap()
+            Return "FldPostcodeCap"
         End Get
     End Property
     Friend Shared ReadOnly Property FldPostcodePrefix() As String
         Get
-            Return Global.W.ap.FldPostcodePrefix()
+            Return "FldPostcode"
         End Get
     End Property
     Friend Shared ReadOnly Property FldPostpaid() As String
         Get
-            Return Global.W.ap.FldPostpaid()
+            Return "FldPostpaid"
         End Get
     End Property
     Friend Shared ReadOnly Property LayoutFileName() As String
         Get
-            Return Global.W.ap.LayoutFileName()
+            Return "DmPostCard.xml"
         End Get
     End Property
     Friend Shared ReadOnly Property LogoSaveFileName() As String
         Get
-            Return Global.W.ap.LogoSaveFileName()
+            Return "clinic_logo.png"
         End Get
     End Property
     Friend Shared ReadOnly Property MetafileName1() As String
@@ -297,12 +298,12 @@ Partial Friend Class StrRes
     End Property
     Friend Shared ReadOnly Property NotFoundMessagePrefix() As String
         Get
-            Return Global.W.ap.NotFoundMessagePrefix()
+            Return "レイアウトファイル「"
         End Get
     End Property
     Friend Shared ReadOnly Property NotFoundMessageSuffix() As String
         Get
-            Return Global.W.ap.NotFoundMessageSuffix()
+            Return "」が見つかりません。"
         End Get
     End Property
     Friend Shared ReadOnly Property OnPrintScript1() As String
@@ -332,47 +333,47 @@ Partial Friend Class StrRes
     End Property
     Friend Shared ReadOnly Property PostcodeMark() As String
         Get
-            Return Global.W.ap.PostcodeMark()
+            Return "〒"
         End Get
     End Property
     Friend Shared ReadOnly Property PostcodeSeparator() As String
         Get
-            Return Global.W.ap.PostcodeSeparator()
+            Return "-"
         End Get
     End Property
     Friend Shared ReadOnly Property RegKeyImageFolder() As String
         Get
-            Return Global.W.ap.RegKeyImageFolder()
+            Return "ImageFolder"
         End Get
     End Property
     Friend Shared ReadOnly Property ReportName() As String
         Get
-            Return Global.W.ap.ReportName()
+            Return "DmPostCard"
         End Get
     End Property
     Friend Shared ReadOnly Property ScriptNewLine() As String
         Get
-            Return Global.W.ap.ScriptNewLine()
+            Return vbCrLf
         End Get
     End Property
     Friend Shared ReadOnly Property SqlSelectAllFrom() As String
         Get
-            Return Global.W.ap.SqlSelectAllFrom()
+            Return "SELECT * FROM "
         End Get
     End Property
     Friend Shared ReadOnly Property TelPrefix() As String
         Get
-            Return Global.W.ap.TelPrefix()
+            Return "TEL "
         End Get
     End Property
     Friend Shared ReadOnly Property TypeNameString() As String
         Get
-            Return Global.W.ap.TypeNameString()
+            Return "System.String"
         End Get
     End Property
     Friend Shared ReadOnly Property WarningCaption() As String
         Get
-            Return Global.W.ap.WarningCaption()
+            Return "警告"
         End Get
     End Property
 End Class

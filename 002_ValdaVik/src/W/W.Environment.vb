@@ -13,7 +13,7 @@ Namespace Global.W
         ''' 版の区分 (システムのレジストリ値、未設定は空)
         ''' </summary>
         Friend Shared Function GetVersionMode() As String
-            Return GetRegValue_System(CStr(ap.VersionMode), "")
+            Return GetRegValue_System("VersionMode", "")
         End Function
 
         ''' <summary>

@@ -60,8 +60,8 @@ Namespace Global.W
                     Dim dt As New DataTable
                     da.Fill(dt)
                     If dt.Rows.Count > 0 Then
-                        lblName.Text = CStr(dt.Rows(0).Item(ap.ryokin_name()))
-                        lblPrice.Text = CStr(dt.Rows(0).Item(ap.ryokin_en()))
+                        lblName.Text = CStr(dt.Rows(0).Item("ryokin_name"))
+                        lblPrice.Text = CStr(dt.Rows(0).Item("unitprice"))
                     End If
                 End Using
             Catch ex As Exception

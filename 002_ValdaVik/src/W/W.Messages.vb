@@ -24,7 +24,7 @@ Namespace Global.W
         ''' データ更新の失敗を知らせる
         ''' </summary>
         Friend Shared Sub EventChangedData(msg As String)
-            System.Windows.Forms.MessageBox.Show(msg, CStr(ap.EventChangedDataTitle), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            System.Windows.Forms.MessageBox.Show(msg, "エラー", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End Sub
 
     End Class
