@@ -198,6 +198,17 @@ Public Class SystemMasterTests
                 Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
                 Member(Of TextBox)(dlg, "tbx_medicine_name").Text = entry
                 Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
+                If entry = "アモキシシリン" Then
+                    ' The group names dialog lists the group codes and writes an edited name back.
+                    d.On(Of ValdaVik.DialogEkartePsGrpTypeEdit)(Sub(f)
+                                                                    Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg")
+                                                                    Assert.Equal("01", CStr(grid(grid.Rows.Fixed, "code")))
+                                                                    grid(grid.Rows.Fixed, "name") = "内服薬"
+                                                                    Press(f, "btn_ok")
+                                                                End Sub)
+                    Press(dlg, "btn_ps_grp")
+                    Assert.Equal("内服薬", CStr(Member(Of DataTable)(dlg, "dy").Rows(0)("bunrui_name")))
+                End If
                 Assert.Null(FormEvents.Click(dlg, "btn_ok_Click"))
                 If entry = "セファレキシン" Then
                     ' The second entry first took the number of the first: the warning shows and nothing is added.
