@@ -1,14 +1,14 @@
-' My.btn: the hidden string table W.ap under another name; each member reads W.ap's entry.
+' My.btn: the OK button's captions for adding and editing (DialogBloodEvalAddEdit).
 Namespace Global.ValdaVik.My
     Partial Friend Class btn
         Friend Shared ReadOnly Property edit() As String
             Get
-                Return Global.W.ap.edit()
+                Return "変更"
             End Get
         End Property
         Friend Shared ReadOnly Property ok() As String
             Get
-                Return Global.W.ap.ok()
+                Return "登録"
             End Get
         End Property
     End Class
