@@ -626,3 +626,20 @@ CREATE TABLE TBL_PRINTER (
 );
 -- キャッシュドロアの行 (機器コード 4): 画面は codename 列を足した後に3列の INSERT をするので、行は初めからある
 INSERT INTO TBL_MASTER (f_marbnum, f_marval, f_note) VALUES (4, '0', '');
+-- 電子カルテのマスタ (DialogEkarteInquiryTpl 定型文; DialogEkartePrescriptionFile が書き出す処方単位・処方分類)
+CREATE TABLE MST_INQUIRY_TPL (
+    ID int IDENTITY(1,1) PRIMARY KEY,
+    INQUIRY_TITLE nvarchar(100) COLLATE NOCASE,
+    INIT_TEXT nvarchar(2000) COLLATE NOCASE,
+    INQUIRY_NO int
+);
+
+CREATE TABLE processing_med_type (
+    bunrui_code nvarchar(10) COLLATE NOCASE,
+    bunrui_name nvarchar(100) COLLATE NOCASE
+);
+
+CREATE TABLE processing_grp (
+    bunrui_code nvarchar(10) COLLATE NOCASE,
+    bunrui_name nvarchar(100) COLLATE NOCASE
+);

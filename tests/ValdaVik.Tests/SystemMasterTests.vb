@@ -163,7 +163,7 @@ Public Class SystemMasterTests
     End Sub
 
     <Fact>
-    Public Sub EkartePrescription_ListStopsAtItsHiddenTables_AddDialogAtItsHiddenColumns()
+    Public Sub EkartePrescription_ListStopsAtItsHiddenTables_AddDialogTakesTwoEntries()
         Using list As New ValdaVik.FormEkartePrescription, d As New ModalDriver
             ' GetInitData reads hidden tables (W.ad.T/Z/h) and swallows the failure, so Shown
             ' finds no columns to sort the list by. (Load and Shown are raised as ShowDialog
@@ -177,28 +177,89 @@ Public Class SystemMasterTests
             Assert.Null(FormEvents.Click(list, "btn_file_io_Click"))
             Assert.Contains("DialogEkartePrescriptionFile", d.Seen)
         End Using
+        ' The add dialog on lists with the prescription master's columns (the ones the hidden
+        ' table would hold): the group and medicine type combos make the number's prefix.
         Dim prescriptions As New DataTable
-        Using dlg As New ValdaVik.DialogEkartePrescriptionAddEdit(prescriptions, New DataTable, New DataTable), d As New ModalDriver
-            dlg.Show()
-            Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
-            Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
-            Assert.Equal("", Member(Of Label)(dlg, "lbl_ryokin_name").Text)
-            Dim ex = FormEvents.Click(dlg, "btn_ok_Click")
-            Assert.IsType(Of ArgumentNullException)(ex)
-            Assert.Equal(DialogResult.None, dlg.DialogResult)
-        End Using
-        Assert.Equal(0, prescriptions.Rows.Count)
+        For Each name In {"ps_no", "medicine_code", "juchumeisai_number", "medicine_name", "medicine_type", "efficacy_type", "treat_method", "treat_part", "treat_effect", "admin_amount", "db_no", "url", "tokurei_ryoukin_no"}
+            prescriptions.Columns.Add(name)
+        Next
+        Dim groups As New DataTable
+        For Each name In {"bunrui_code", "bunrui_name", "bunruikomoku_bunrui_kubun", "disp_range"}
+            groups.Columns.Add(name)
+        Next
+        Dim types As DataTable = groups.Clone()
+        groups.Rows.Add("01", "内服", "01", "1")
+        types.Rows.Add("02", "錠剤", "02", "1")
+        For Each entry In {"アモキシシリン", "セファレキシン"}
+            Using dlg As New ValdaVik.DialogEkartePrescriptionAddEdit(prescriptions, groups, types), d As New ModalDriver
+                dlg.Show()
+                Assert.Equal("0102", Member(Of Label)(dlg, "lbl_ps_no_prefix").Text)
+                Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "001"
+                Member(Of TextBox)(dlg, "tbx_medicine_name").Text = entry
+                Member(Of TextBox)(dlg, "tbx_ryokin_no").Text = "12"
+                If entry = "アモキシシリン" Then
+                    ' The group names dialog lists the group codes and writes an edited name back.
+                    d.On(Of ValdaVik.DialogEkartePsGrpTypeEdit)(Sub(f)
+                                                                    Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg")
+                                                                    Assert.Equal("01", CStr(grid(grid.Rows.Fixed, "code")))
+                                                                    grid(grid.Rows.Fixed, "name") = "内服薬"
+                                                                    Press(f, "btn_ok")
+                                                                End Sub)
+                    Press(dlg, "btn_ps_grp")
+                    Assert.Equal("内服薬", CStr(Member(Of DataTable)(dlg, "dy").Rows(0)("bunrui_name")))
+                End If
+                Assert.Null(FormEvents.Click(dlg, "btn_ok_Click"))
+                If entry = "セファレキシン" Then
+                    ' The second entry first took the number of the first: the warning shows and nothing is added.
+                    Assert.True(Member(Of Label)(dlg, "lbl_warn_dupe").Visible)
+                    Assert.Equal(DialogResult.None, dlg.DialogResult)
+                    Member(Of TextBox)(dlg, "tbx_ps_no_suffix").Text = "002"
+                    Assert.Null(FormEvents.Click(dlg, "btn_ok_Click"))
+                End If
+                Assert.Equal(DialogResult.OK, dlg.DialogResult)
+            End Using
+        Next
+        Assert.Equal({"0102001|アモキシシリン|12", "0102002|セファレキシン|12"}, prescriptions.Rows.Cast(Of DataRow)().Select(Function(r) r("ps_no") & "|" & r("medicine_name") & "|" & r("tokurei_ryoukin_no")).ToArray())
     End Sub
 
     <Fact>
-    Public Sub EkarteInquiryTemplates_LoadStopsAtItsHiddenSelect()
-        Using tpl As New ValdaVik.DialogEkarteInquiryTpl, d As New ModalDriver
-            Dim ex = FormEvents.Load(tpl)
-            Assert.IsType(Of InvalidOperationException)(ex)
-            Assert.Contains("DialogEkarteInquiryTpl_Load", ex.StackTrace)
+    Public Sub EkarteInquiryTemplates_AddEditDeleteAndSave()
+        Sql("DELETE FROM MST_INQUIRY_TPL")
+        Sql("INSERT INTO MST_INQUIRY_TPL (INQUIRY_TITLE, INIT_TEXT, INQUIRY_NO) VALUES (N'食欲', N'食欲はありますか', 1)")
+        Sql("INSERT INTO MST_INQUIRY_TPL (INQUIRY_TITLE, INIT_TEXT, INQUIRY_NO) VALUES (N'嘔吐', N'吐きましたか', 2)")
+        Dim listed As Integer = 0, shownText As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.DialogEkarteInquiryTpl)(Sub(f)
+                                                          Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_title")
+                                                          listed = grid.Rows.Count - grid.Rows.Fixed
+                                                          shownText = Member(Of TextBox)(f, "tbx_tpl").Text
+                                                          Press(f, "btn_add_item")
+                                                          grid.Row = grid.Rows.Fixed
+                                                          Press(f, "btn_edit_item")
+                                                          ' Cancel at the first delete question keeps the row; OK at the second deletes it.
+                                                          grid.Row = grid.Rows.Fixed + 1
+                                                          d.Answers.Enqueue(DialogResult.Cancel)
+                                                          Press(f, "btn_delete_item")
+                                                          d.Answers.Enqueue(DialogResult.OK)
+                                                          Press(f, "btn_delete_item")
+                                                          d.Answers.Enqueue(DialogResult.Yes)
+                                                          Press(f, "btn_ok")
+                                                      End Sub)
+            Dim addEdit As Integer = 0
+            d.Steps(GetType(ValdaVik.DialogEkarteInquiryAddEdit)) = Sub(f)
+                                                                        addEdit += 1
+                                                                        Member(Of TextBox)(f, "tbx_title").Text = If(addEdit = 1, "下痢", "食欲(改)")
+                                                                        If addEdit = 1 Then Member(Of TextBox)(f, "tbx_tpl").Text = "便の様子は"
+                                                                        Press(f, "btn_ok")
+                                                                    End Sub
+            d.RunHandler(main, "btn_etc11_Click")
+            Assert.Empty(d.Errors)
+            Assert.Equal(2, addEdit)
+            Assert.Equal(3, d.Messages.Count)
         End Using
-        Using main As New ValdaVik.FormMain, d As New ModalDriver
-            Assert.NotNull(FormEvents.Click(main, "btn_etc11_Click"))
-        End Using
+        Assert.Equal(2, listed)
+        Assert.Equal("食欲はありますか", shownText)
+        ' The templates are written back with their order renumbered from 1.
+        Assert.Equal({"食欲(改)|食欲はありますか|1", "下痢|便の様子は|2"}, RowTexts("SELECT INQUIRY_TITLE, INIT_TEXT, INQUIRY_NO FROM MST_INQUIRY_TPL ORDER BY INQUIRY_NO"))
     End Sub
 End Class
