@@ -359,6 +359,7 @@ CREATE TABLE MST_DIAG_NAME_ANICOM (
 CREATE TABLE TBL_FRIEND (
     no INTEGER PRIMARY KEY,
     name1 nvarchar(100) COLLATE NOCASE,
+    addr nvarchar(200) COLLATE NOCASE,
     yakuwari nvarchar(100) COLLATE NOCASE,
     jika1 nvarchar(20) COLLATE NOCASE,
     jika2 nvarchar(20) COLLATE NOCASE,

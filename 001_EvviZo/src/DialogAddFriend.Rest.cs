@@ -15,7 +15,7 @@ namespace EvviZo
             this.lbl_tel1.Text = this.m_Tel1;
         }
 
-        // 友人（着信登録先）の登録: 表と列の名前は隠し文字列、値はパラメータで渡す
+        // 友人（着信登録先）の登録: 表の名前は設定 (w.ac)、値はパラメータで渡す
         private void AddRegisterParameters(System.Data.SqlClient.SqlCommand cmd)
         {
             cmd.Parameters.AddWithValue("@name", this.tbx_name.Text);
@@ -28,13 +28,13 @@ namespace EvviZo
 
         private string GetRegisterSql1()
         {
-            return (string)global::g.kk.gxbcd() + w.ac.TBL_FRIEND + (string)global::g.kk.gxbce();
+            return "INSERT INTO " + w.ac.TBL_FRIEND + " (name1, addr, tel, jika1, rev) VALUES (@name, @addr, @tel1, @tel2, @memo)";
         }
 
         // 着信履歴の行に登録した名前を残す
         private string GetRegisterSql2()
         {
-            return (string)global::g.kk.gxbcf() + w.ac.TBL_CALLHISTORY + (string)global::g.kk.gxbcg();
+            return "UPDATE " + w.ac.TBL_CALLHISTORY + " SET CUST_NAME = @name WHERE SERIAL_NO = @calling_id";
         }
     }
 }

@@ -25,7 +25,7 @@ namespace EvviZo
 			{
 				return false;
 			}
-			string column = (string)global::g.kk.yxr();
+			string column = "pc_nickname";
 			if (!_table.Columns.Contains(column))
 			{
 				return true;

@@ -29,7 +29,7 @@ namespace EvviZo
 		/// </summary>
 		private void ShowHistory()
 		{
-			string petColumn = (string)global::g.kk.yha();
+			string petColumn = "pet_id";
 			currentFilter = rbtn_pet_select.Checked && visitorTable.Columns.Contains(petColumn) ? petColumn + " = " + Conversions.ToString(petId) : "";
 			visitorView = Filtered(visitorTable, currentFilter);
 			hospView = Filtered(hospTable, hospTable.Columns.Contains(petColumn) ? currentFilter : "");

@@ -429,7 +429,7 @@ namespace EvviZo
 				ktb = 0;
 				ktc = 0;
 			}
-			string format = (string)global::g.kk.yie();
+			string format = "#,0";
 			_lbl_bill_result.Text = kta.ToString(format);
 			_lbl_payment_cash.Text = ktb.ToString(format);
 			_lbl_payment_creditcard.Text = ktc.ToString(format);

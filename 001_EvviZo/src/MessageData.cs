@@ -7,22 +7,22 @@ namespace EvviZo
 	/// </summary>
 	internal static class MessageData
 	{
-		internal static readonly string MsgAnpwebCopyErrTitle = Conversions.ToString(ResourceStrings.gybgn());
-		internal static readonly string MsgAnpwebErrTitle = Conversions.ToString(ResourceStrings.gybgo());
-		internal static readonly string MsgCautionTitle = Conversions.ToString(ResourceStrings.gybgp());
-		internal static readonly string MsgCheckupResult = Conversions.ToString(ResourceStrings.gybgq());
-		internal static readonly string MsgErr = Conversions.ToString(ResourceStrings.gybgr());
-		internal static readonly string MsgExistingPathDetectionCancel = Conversions.ToString(ResourceStrings.gybgs());
-		internal static readonly string MsghkfrAppTitle = Conversions.ToString(ResourceStrings.gybgt());
-		internal static readonly string msgAuthorityFail = Conversions.ToString(ResourceStrings.gybgu());
-		internal static readonly string msgBenExamDataDoesNotExist = Conversions.ToString(ResourceStrings.gybgv());
-		internal static readonly string msgContactAdmin = Conversions.ToString(ResourceStrings.gybgw());
-		internal static readonly string msgFailCopyAnpwebFile = Conversions.ToString(ResourceStrings.gybgx());
-		internal static readonly string msgFailDetectAnpwebFolder = Conversions.ToString(ResourceStrings.gybgy());
-		internal static readonly string msgFailSearchImageJpg = Conversions.ToString(ResourceStrings.gybgz());
-		internal static readonly string msgFileDoesnotExist = Conversions.ToString(ResourceStrings.gybha());
-		internal static readonly string msgInvalidAnpwebUrl = Conversions.ToString(ResourceStrings.gybhb());
-		internal static readonly string msgNyoExamDataDoesNotExist = Conversions.ToString(ResourceStrings.gybhc());
-		internal static readonly string msgXrayFileDoesnotExist = Conversions.ToString(ResourceStrings.gybhd());
+		internal static readonly string MsgAnpwebCopyErrTitle = "公開ファイルのコピーエラー";
+		internal static readonly string MsgAnpwebErrTitle = "公開フォルダーのエラー";
+		internal static readonly string MsgCautionTitle = "注意";
+		internal static readonly string MsgCheckupResult = "健康診断結果";
+		internal static readonly string MsgErr = "エラー";
+		internal static readonly string MsgExistingPathDetectionCancel = "\r\nが見つからないため、処理を中止します。";
+		internal static readonly string MsghkfrAppTitle = "ファイルを開く";
+		internal static readonly string msgAuthorityFail = "\r\nに書き込む権限がありません。";
+		internal static readonly string msgBenExamDataDoesNotExist = "便検査のデータがありません。ID：";
+		internal static readonly string msgContactAdmin = "\r\nシステム管理者に連絡してください。";
+		internal static readonly string msgFailCopyAnpwebFile = "公開フォルダーへファイルをコピーできませんでした。\r\n";
+		internal static readonly string msgFailDetectAnpwebFolder = "公開フォルダー：";
+		internal static readonly string msgFailSearchImageJpg = "画像を表示できませんでした。\r\n";
+		internal static readonly string msgFileDoesnotExist = "ファイルがありません：";
+		internal static readonly string msgInvalidAnpwebUrl = "公開フォルダーが設定されていません。";
+		internal static readonly string msgNyoExamDataDoesNotExist = "尿検査のデータがありません。";
+		internal static readonly string msgXrayFileDoesnotExist = "レントゲンのファイルがありません：";
 	}
 }

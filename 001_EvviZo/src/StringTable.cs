@@ -55,19 +55,19 @@ namespace EvviZo
 		internal static string TooltipSearchText() { return "\r\n"; }
 		internal static string TooltipReplaceText() { return "\n"; }
 
-		// DialogConsultCommentAddEdit: the comment dialog's titles, prompts and last-comment query are hidden
-		// strings (g.kk).
-		internal static object CommentAddTitle() { return global::g.kk.gxbya(); }
-		internal static object CommentEditTitle() { return global::g.kk.gxbyb(); }
-		internal static object CommentAddConfirm() { return global::g.kk.gxbyc(); }
-		internal static object CommentEditConfirm() { return global::g.kk.gxbyd(); }
-		internal static object ConfirmCaption() { return global::g.kk.gxbye(); }
-		internal static object LastCommentSql1() { return global::g.kk.gxbyf(); }
-		internal static object LastCommentSql2() { return global::g.kk.gxbyg(); }
-		internal static object LastCommentSql3() { return global::g.kk.gxbyh(); }
-		internal static object LastCommentSql4() { return global::g.kk.gxbyi(); }
-		internal static object LastCommentSql5() { return global::g.kk.gxbyj(); }
-		internal static object LastCommentColumn() { return global::g.kk.gxbyk(); }
+		// DialogConsultCommentAddEdit: the comment dialog's titles and prompts, and the pet's latest comment
+		// before the comment date (the comment table joined to the consult history it belongs to).
+		internal static object CommentAddTitle() { return "コメント追加"; }
+		internal static object CommentEditTitle() { return "コメント編集"; }
+		internal static object CommentAddConfirm() { return "コメントを登録します。よろしいですか？"; }
+		internal static object CommentEditConfirm() { return "コメントを更新します。よろしいですか？"; }
+		internal static object ConfirmCaption() { return "確認"; }
+		internal static object LastCommentSql1() { return "SELECT TOP 1 c.comment FROM "; }
+		internal static object LastCommentSql2() { return " c INNER JOIN "; }
+		internal static object LastCommentSql3() { return " h ON h.history_id = c.history_id WHERE h.pet_id = "; }
+		internal static object LastCommentSql4() { return " AND c.comment_date < '"; }
+		internal static object LastCommentSql5() { return "' ORDER BY c.comment_date DESC"; }
+		internal static object LastCommentColumn() { return "comment"; }
 
 		// DialogPsSetName: the keys sent in place of Enter (on to the next field).
 		internal static class Instance

@@ -38,53 +38,53 @@ namespace EvviZo
 		internal static readonly string CLM_UP_DATE = "up_date";
 		internal static readonly string CLM_VIEW_DATE = "view_date";
 		internal static readonly string PATH_DATA_TREATMENT_DIR = w.ac.PATH_DATA_TREATMENT_DIR;
-		internal static readonly string TBL_CONSULT = Conversions.ToString(ResourceStrings.gybda());
+		internal static readonly string TBL_CONSULT = "TBL_CONSULT";
 		internal static readonly string TBL_CONSULT_HISTORY = w.ac.TBL_CONSULT_HISTORY;
 		internal static readonly string TBL_IMAGES = w.ac.TBL_IMAGES;
 		internal static readonly string TBL_PETDATA = w.ac.TBL_PETDATA;
-		internal static readonly string TBL_TREATMENT_MEMO = Conversions.ToString(ResourceStrings.gybdb());
+		internal static readonly string TBL_TREATMENT_MEMO = "TBL_TREATMENT_MEMO";
 		internal static readonly string db_cnn_str = w.ac.ConnectionString;
 
 		internal static class CST_FOLDER_ERROR_CONST
 		{
-			internal static readonly string STR1 = Conversions.ToString(ResourceStrings.gycaa());
-			internal static readonly string STR3 = Conversions.ToString(ResourceStrings.gycab());
-			internal static readonly string STR5 = Conversions.ToString(ResourceStrings.gycac());
-			internal static readonly string STR6 = Conversions.ToString(ResourceStrings.gycad());
-			internal static readonly string STR7 = Conversions.ToString(ResourceStrings.gycae());
-			internal static readonly string STR8 = Conversions.ToString(ResourceStrings.gycaf());
-			internal static readonly string STR9 = Conversions.ToString(ResourceStrings.gycag());
+			internal static readonly string STR1 = "画像ファイルが見つかりません。\r\n";
+			internal static readonly string STR3 = "画像を開けませんでした。\r\n";
+			internal static readonly string STR5 = "画像表示エラー";
+			internal static readonly string STR6 = "\r\nを確認してください。";
+			internal static readonly string STR7 = "動画ファイルが見つかりません。\r\n";
+			internal static readonly string STR8 = "動画再生エラー";
+			internal static readonly string STR9 = "動画を開けませんでした。\r\n";
 		}
 
 		internal static class CST_IMG_TYPE_CONST
 		{
-			internal static readonly string IMG_CNSLT = Conversions.ToString(ResourceStrings.gycah());
-			internal static readonly string IMG_CNSLT_A = Conversions.ToString(ResourceStrings.gycai());
-			internal static readonly string IMG_CNSLT_I = Conversions.ToString(ResourceStrings.gycaj());
-			internal static readonly string IMG_CNSLT_L = Conversions.ToString(ResourceStrings.gycak());
-			internal static readonly string IMG_CNSLT_M = Conversions.ToString(ResourceStrings.gycal());
-			internal static readonly string IMG_CNSLT_MKN = Conversions.ToString(ResourceStrings.gycam());
-			internal static readonly string IMG_CNSLT_MOV = Conversions.ToString(ResourceStrings.gycan());
-			internal static readonly string IMG_CNSLT_PRT = Conversions.ToString(ResourceStrings.gycao());
-			internal static readonly string IMG_CNSLT_SND = Conversions.ToString(ResourceStrings.gycap());
-			internal static readonly string IMG_CNSLT_VOICE = Conversions.ToString(ResourceStrings.gycaq());
+			internal static readonly string IMG_CNSLT = ".jpg";
+			internal static readonly string IMG_CNSLT_A = ".avi";
+			internal static readonly string IMG_CNSLT_I = ".wav";
+			internal static readonly string IMG_CNSLT_L = ".wmv";
+			internal static readonly string IMG_CNSLT_M = ".mp4";
+			internal static readonly string IMG_CNSLT_MKN = ".mp3";
+			internal static readonly string IMG_CNSLT_MOV = ".mov";
+			internal static readonly string IMG_CNSLT_PRT = ".wma";
+			internal static readonly string IMG_CNSLT_SND = ".m4a";
+			internal static readonly string IMG_CNSLT_VOICE = ".mpg";
 		}
 
 		internal static class CST_PUB_NAME_CONST
 		{
-			internal static readonly string DATA_TYPE = Conversions.ToString(ResourceStrings.gycar());
-			internal static readonly string ERROR = Conversions.ToString(ResourceStrings.gycas());
-			internal static readonly string ERROR_MESSAGE = Conversions.ToString(ResourceStrings.gycat());
-			internal static readonly string FILE_SAVE = Conversions.ToString(ResourceStrings.gycau());
-			internal static readonly string FILE_SAVE_MESSAGE = Conversions.ToString(ResourceStrings.gycav());
-			internal static readonly string IMG_MOVIE = Conversions.ToString(ResourceStrings.gycaw());
-			internal static readonly string IMG_PICTURE = Conversions.ToString(ResourceStrings.gycax());
-			internal static readonly string IMG_VOICE = Conversions.ToString(ResourceStrings.gycay());
-			internal static readonly string REPLY_MAIL = Conversions.ToString(ResourceStrings.gycaz());
-			internal static readonly string SAVE_FILE = Conversions.ToString(ResourceStrings.gycba());
-			internal static readonly string SAVE_MESSAGE = Conversions.ToString(ResourceStrings.gycbb());
-			internal static readonly string SHOW_VIEW_MENU = Conversions.ToString(ResourceStrings.gycbc());
-			internal static readonly string TREATMENT_MEMO = Conversions.ToString(ResourceStrings.gycbd());
+			internal static readonly string DATA_TYPE = "ファイル *";
+			internal static readonly string ERROR = "エラー";
+			internal static readonly string ERROR_MESSAGE = "エラー";
+			internal static readonly string FILE_SAVE = "名前を付けて保存";
+			internal static readonly string FILE_SAVE_MESSAGE = "ファイルを保存できませんでした。\r\n";
+			internal static readonly string IMG_MOVIE = "動画";
+			internal static readonly string IMG_PICTURE = "画像";
+			internal static readonly string IMG_VOICE = "音声";
+			internal static readonly string REPLY_MAIL = "メールで返信";
+			internal static readonly string SAVE_FILE = "名前を付けて保存";
+			internal static readonly string SAVE_MESSAGE = " を保存しました。";
+			internal static readonly string SHOW_VIEW_MENU = "を表示";
+			internal static readonly string TREATMENT_MEMO = "治療メモ";
 		}
 
 		internal static class PublicTypeName

@@ -1,50 +1,49 @@
 namespace g
 {
     /// <summary>
-    /// The headings of the elapsed-days sheet of FormSpreadsheet.3.cs (using static g.CommonData): hidden texts of
-    /// the kk table under readable names. PageMax: the most rows the by-day sheet shows (FormSpreadsheet.DispDataCountByDay),
-    /// the grid row limit the spreadsheet sets (FormSpreadsheet.2.cs, MaxRowCount).
+    /// The headings of the elapsed-days sheet of FormSpreadsheet.3.cs (using static g.CommonData), left to right.
+    /// PageMax: the most rows the by-day sheet shows (FormSpreadsheet.DispDataCountByDay), the grid row limit the spreadsheet sets (FormSpreadsheet.2.cs, MaxRowCount).
     /// </summary>
     internal static class CommonData
     {
         internal static object KeikaHeaderCol1()
         {
-            return kk.gxbcp();
+            return "日付";
         }
 
         internal static object KeikaHeaderCol2()
         {
-            return kk.gxbcq();
+            return "経過日数";
         }
 
         internal static object KeikaHeaderCol3_4()
         {
-            return kk.gxbcr();
+            return "体温";
         }
 
         internal static object KeikaHeaderCol5_6()
         {
-            return kk.gxbcs();
+            return "体重";
         }
 
         internal static object KeikaHeaderCol8_9()
         {
-            return kk.gxbct();
+            return "処置";
         }
 
         internal static object KeikaHeaderCol10()
         {
-            return kk.gxbcu();
+            return "食欲";
         }
 
         internal static object KeikaHeaderCol11()
         {
-            return kk.gxbcv();
+            return "排便";
         }
 
         internal static object KeikaHeaderCol12()
         {
-            return kk.gxbcw();
+            return "排尿";
         }
 
         internal const int PageMax = 10000;
