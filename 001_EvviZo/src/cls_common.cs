@@ -1,18 +1,23 @@
 using System;
 using System.Drawing;
+using System.IO;
 
 namespace EvviZo
 {
 	/// <summary>
-	/// Helpers of the accounting print and the journal tool launch (FormAccount.8.cs). They throw
-	/// NotSupportedException.
+	/// Helpers of the accounting print and the journal tool launch (FormAccount.8.cs). The logo and the file delete do
+	/// their work; the debug log and the DEVMODE are only reached behind the hidden printer section (cls_Const.pl),
+	/// and the deposit entry (a) is hidden: those throw NotSupportedException.
 	/// </summary>
 	internal static class cls_common
 	{
 		// FormAccount.8.cs:374 (the clinic logo of the spec sheet)
 		internal static Bitmap bmp_select(string path)
 		{
-			throw new NotSupportedException("cls_common.bmp_select");
+			using (Image image = Image.FromFile(path))
+			{
+				return new Bitmap(image);
+			}
 		}
 
 		// FormAccount.8.cs:414
@@ -30,7 +35,8 @@ namespace EvviZo
 		// FormAccount.8.cs:663,732
 		internal static void os_DeleteFile_force(string path)
 		{
-			throw new NotSupportedException("cls_common.os_DeleteFile_force");
+			File.SetAttributes(path, FileAttributes.Normal);
+			File.Delete(path);
 		}
 
 		// FormAccount.8.cs:604 (wno: a deposit entry)

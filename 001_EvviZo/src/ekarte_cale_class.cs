@@ -6,8 +6,8 @@ namespace EvviZo
 {
 	/// <summary>
 	/// Helpers of the karte item list's input boxes (UserCtrlEkarteItemList): the box's font size, and the pop-up
-	/// handling of a box over the grid. The font size is read and set on the box's own font; the pop-up handling
-	/// throws NotSupportedException.
+	/// handling of a box over the grid. The font size is read and set on the box's own font; the box's caret is
+	/// hidden and put back as the medical memo does it (modCaret).
 	/// </summary>
 	internal static class ekarte_cale_class
 	{
@@ -24,19 +24,19 @@ namespace EvviZo
 		// UserCtrlEkarteItemList.cs:1012 (the box shown where the grid was clicked)
 		internal static void Handle(TextBox tbx, Point location)
 		{
-			throw new NotSupportedException("ekarte_cale_class.Handle");
+			modCaret.ShowCaret(tbx, location);
 		}
 
 		// UserCtrlEkarteItemList.cs:948,1023
 		internal static void UNHandle(TextBox tbx)
 		{
-			throw new NotSupportedException("ekarte_cale_class.UNHandle");
+			modCaret.DestroyCaret(tbx);
 		}
 
 		// UserCtrlEkarteItemList.cs:1047 (where the grid was clicked)
 		internal static Point GetLocation()
 		{
-			throw new NotSupportedException("ekarte_cale_class.GetLocation");
+			return modCaret.GetCaretPos();
 		}
 	}
 }

@@ -1,12 +1,11 @@
-using System;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace EvviZo
 {
 	/// <summary>
-	/// The caret of the medical memo's active text box (DialogEkarteMedicalMemo). The selection length is set on the
-	/// box; the caret calls throw NotSupportedException.
+	/// The caret of the medical memo's active text box (DialogEkarteMedicalMemo): its place is read from the focused
+	/// box, hidden while a grid has focus and put back at the saved place.
 	/// </summary>
 	internal static class modCaret
 	{
@@ -18,19 +17,27 @@ namespace EvviZo
 		// DialogEkarteMedicalMemo.cs:418,436
 		internal static void DestroyCaret(TextBox tbx)
 		{
-			throw new NotSupportedException("modCaret.DestroyCaret");
+			tbx.HideSelection = true;
 		}
 
 		// DialogEkarteMedicalMemo.cs:427
 		internal static void ShowCaret(TextBox tbx, Point position)
 		{
-			throw new NotSupportedException("modCaret.ShowCaret");
+			tbx.HideSelection = false;
+			tbx.SelectionStart = tbx.GetCharIndexFromPosition(position);
 		}
 
 		// DialogEkarteMedicalMemo.cs:454
+		// The caret of the text box that has the focus, in the box's own coordinates.
 		internal static Point GetCaretPos()
 		{
-			throw new NotSupportedException("modCaret.GetCaretPos");
+			Control control = Form.ActiveForm;
+			while (control is ContainerControl && ((ContainerControl)control).ActiveControl != null)
+			{
+				control = ((ContainerControl)control).ActiveControl;
+			}
+			TextBox tbx = control as TextBox;
+			return tbx == null ? Point.Empty : tbx.GetPositionFromCharIndex(tbx.SelectionStart);
 		}
 	}
 }
