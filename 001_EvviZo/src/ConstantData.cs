@@ -25,7 +25,7 @@ namespace EvviZo
 		internal static readonly string SQL_ON_BenExam_WHERE_ID = " h ON h.history_id = e.history_id WHERE e.ben_kensa_id = ";
 		internal static readonly string SQL_ON_NyoExam_WHERE_ID = " h ON h.history_id = e.history_id WHERE e.nyo_kensa_id = ";
 		internal static readonly string SQL_QUOTE = "'";
-		internal static readonly string SQL_SELECT_COLUMN_VisitorId = ", (SELECT v.visitor_id FROM ";
+		internal static readonly string SQL_SELECT_COLUMN_VisitorId = ", (SELECT TOP 1 v.visitor_id FROM ";
 		internal static string SQL_SELECT_FROM_PetConsultHistory { get { return " FROM " + w.ac.TBL_CONSULT_HISTORY + " h"; } }
 		internal static readonly string SQL_SELECT_OwnerEND = " v WHERE v.pet_id = h.pet_id) AS VisitorId";
 		internal static readonly string SQL_SELECT_PetName = "SELECT h.*, (SELECT p.PetName FROM ";
