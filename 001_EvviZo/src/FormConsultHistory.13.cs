@@ -244,7 +244,7 @@ namespace EvviZo
 			// order.
 			if (!b || this.mzp[0])
 			{
-				string s = this.gq(a, b);
+				string s = this.RenderSingleConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
 				{
 					ret.Append(s);
@@ -252,7 +252,7 @@ namespace EvviZo
 			}
 			if (!b || this.mzp[1])
 			{
-				string s = this.F(a, b);
+				string s = this.RenderSummaryConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
 				{
 					ret.Append(s);
@@ -308,7 +308,7 @@ namespace EvviZo
 					}
 					if (!b || this.mzp[6])
 					{
-						string s = this.a(consultProcedureList, a, b);
+						string s = this.BuildSteroidHtml(consultProcedureList, a, b);
 						if (Operators.CompareString(s, "", false) != 0)
 						{
 							ret.Append(s);
@@ -318,7 +318,7 @@ namespace EvviZo
 			}
 			if (!b || this.mzp[3])
 			{
-				string s = this.Q(a, b);
+				string s = this.RenderDetailConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
 				{
 					ret.Append(s);
@@ -326,7 +326,7 @@ namespace EvviZo
 			}
 			if (!b || this.mzp[4])
 			{
-				string s = this.r(a, b);
+				string s = this.RenderAttachmentConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
 				{
 					ret.Append(s);
@@ -349,7 +349,7 @@ namespace EvviZo
 					}
 					if (!b || this.mzp[2])
 					{
-						string s = this.b(a, b);
+						string s = this.RenderNoteConsult(a, b);
 						if (Operators.CompareString(s, "", false) != 0)
 						{
 							ret.Append(s);
@@ -660,27 +660,27 @@ namespace EvviZo
 				// consultation memo rows.
 				if (kwList.Count > 0)
 				{
-					memo.Append(this.a(kwList, print));
+					memo.Append(this.BuildTreatmentListHtml(kwList, print));
 				}
 				if (kcMemoID != -1)
 				{
-					memo.Append(this.nak(kcMemoID, print));
+					memo.Append(this.BuildFilariaExamHtml(kcMemoID, print));
 				}
 				if (ntMemoID != -1)
 				{
-					memo.Append(this.x(ntMemoID, print));
+					memo.Append(this.BuildCautionHtml(ntMemoID, print));
 				}
 				if (rcMemoIDList.Count > 0)
 				{
-					memo.Append(this.wq(rcMemoIDList, print));
+					memo.Append(this.BuildEnterotoxinExamListHtml(rcMemoIDList, print));
 				}
 				if (dcMemoIDList.Count > 0)
 				{
-					memo.Append(this.nak(dcMemoIDList, print));
+					memo.Append(this.BuildEarExamListHtml(dcMemoIDList, print));
 				}
 				if (consultMemo.Rows.Count > 0)
 				{
-					memo.Append(this.a(consultMemo, print));
+					memo.Append(this.BuildSymptomHtml(consultMemo, print));
 				}
 				actionMemo = actionMemo.Replace((string)kk.anwa(), memo.ToString());
 				return actionMemo;

@@ -350,7 +350,7 @@ namespace EvviZo
 		private void nbt(object sender, System.EventArgs e)
 		{
 			this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-			global::w.e.xig(this.mta.w);
+			global::w.e.StartLinkedApp(this.mta.w);
 			this.Cursor = System.Windows.Forms.Cursors.Default;
 		}
 

@@ -1,7 +1,9 @@
 using System;
+using System.Collections.Generic;
 using System.Data;
 using System.Data.SqlClient;
 using System.IO;
+using System.Text;
 using System.Windows.Forms;
 using C1.Win.C1FlexGrid;
 using Microsoft.VisualBasic.CompilerServices;
@@ -24,6 +26,70 @@ namespace EvviZo
 			{
 				F(mta.w, date);
 			}
+		}
+
+		// Reads the pet's karte and shows the day: the consult of the day alone, or with the consults
+		// before it (dispHistoryRadio), newest first. The tables of the consults shown (SOAP, treatment,
+		// exams, comments, prevention) are read on one connection, the exam lists show them, and each
+		// consult is drawn by wq for the screen (not for print).
+		private void F(int petId, string date)
+		{
+			ekarteConsultDateLabel.Text = date;
+			List<int> shown = new List<int>();
+			try
+			{
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					SqlCommand command = connection.CreateCommand();
+					command.CommandText = "SELECT " + (string)global::g.kk.ahax() + " FROM " + global::w.ac.TBL_CONSULT_HISTORY + " WHERE gairai_id = @pet_id AND consult_day " + (dispOneRadio.Checked ? "=" : "<=") + " @consult_day ORDER BY consult_day DESC";
+					command.Parameters.AddWithValue("@pet_id", petId);
+					command.Parameters.AddWithValue("@consult_day", date);
+					using (SqlDataReader reader = command.ExecuteReader())
+					{
+						while (reader.Read())
+						{
+							shown.Add(Conversions.ToInteger(reader[0]));
+						}
+					}
+					command.Parameters.Clear();
+					a(command, shown);
+					x(command, shown);
+					c(command, shown);
+					wq(command, shown);
+					nak(command, shown);
+					wq(command);
+					nak(command);
+					x(command);
+					c(command);
+					gq(command);
+					F(command);
+					mup = new DataTable();
+					muu = new DataTable();
+					mva = new DataTable();
+					mvc = new DataTable();
+					b(command);
+					Q(command);
+					__n7902699be42c8a8e46fbbb45(command);
+					W(command);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			FillListGrid(fkGrid, mvi);
+			FillListGrid(nkGrid, mvk);
+			FillListGrid(nyGrid, mvm);
+			FillListGrid(bkGrid, mvq);
+			wtn();
+			StringBuilder karte = new StringBuilder();
+			foreach (int historyId in shown)
+			{
+				karte.Append(wq(historyId, false));
+			}
+			dailyWebBrowser.DocumentText = karte.ToString();
 		}
 
 		// Gives the pet a consult on the day (K makes it when the day has none) and shows it.

@@ -122,7 +122,8 @@ namespace EvviZo
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
 		internal w.a Settings;
-		private System.Data.DataTable TemplateTable;
+		// The drawing pieces read the karte's templates (mzl) and its SOAP rows (myl) under these names.
+		private System.Data.DataTable TemplateTable { get { return mzl; } }
 		private System.Delegate myf;
 		private C1.Win.C1FlexGrid.C1FlexGrid mwz;
 		private object myj;
@@ -131,7 +132,7 @@ namespace EvviZo
 		private string myy;
 		private string mzd;
 		private string mzj;
-		private System.Data.DataTable ConsultItemTable;
+		private System.Data.DataTable ConsultItemTable { get { return myl; } }
 		private System.Data.DataTable ConsultSummaryTable;
 		private string MultiRecordPrefix;
 		private string BlockMarkerC;

@@ -89,18 +89,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .13.cs:663
-		private string a(System.Collections.Generic.List<int> p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.a");
-		}
-
-		// .13.cs:683
-		private string a(System.Data.DataTable p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.a");
-		}
-
 		// .14.Designer.cs:518
 		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
@@ -149,12 +137,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .13.cs:311
-		private string a(System.Collections.Generic.List<string> p0, int p1, bool p2)
-		{
-			throw new NotSupportedException("FormConsultHistory.a");
-		}
-
 		// .14.Designer.cs:651, .14.Designer.cs:733
 		private void a(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
 		{
@@ -177,12 +159,6 @@ namespace EvviZo
 		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
-		}
-
-		// .13.cs:352
-		private string b(int p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.b");
 		}
 
 		// .8.cs:760
@@ -411,18 +387,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ExistsConsultHistory");
 		}
 
-		// .13.cs:255
-		private string F(int p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.F");
-		}
-
-		// .15.cs:484, .15.cs:609, .15.cs:620, .15.cs:630
-		private void F(int p0, string p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.F");
-		}
-
 		// .8.cs:497
 		private void FlowLayoutPanelResize()
 		{
@@ -485,12 +449,6 @@ namespace EvviZo
 		private System.Drawing.Image getImageDataFromByte(System.Data.DataRow p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.getImageDataFromByte");
-		}
-
-		// .13.cs:247
-		private string gq(int p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.gq");
 		}
 
 		// .14.Designer.cs:593
@@ -631,18 +589,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
 
-		// .13.cs:667
-		private string nak(int p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.nak");
-		}
-
-		// .13.cs:679
-		private string nak(System.Collections.Generic.List<int> p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.nak");
-		}
-
 		// .14.Designer.cs:759
 		private C1.C1Report.C1Report nak(string p0, EvviZo.DialogPrintSettingCertiNyoBen p1)
 		{
@@ -703,22 +649,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.printMainLogic");
 		}
 
-		// .13.cs:321
-		private string Q(int p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.Q");
-		}
-
 		// .15.cs:124
 		private void Q(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.Q");
-		}
-
-		// .13.cs:329
-		private string r(int p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.r");
 		}
 
 		// .7.cs:546
@@ -1080,12 +1014,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .13.cs:675
-		private string wq(System.Collections.Generic.List<int> p0, bool p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.wq");
-		}
-
 		// .14.Designer.cs:656
 		private C1.C1Report.C1Report wq(string p0, System.Data.DataRow p1)
 		{
@@ -1351,12 +1279,6 @@ namespace EvviZo
 
 		// .3.cs:210
 		private int x(string p0)
-		{
-			throw new NotSupportedException("FormConsultHistory.x");
-		}
-
-		// .13.cs:671
-		private string x(int p0, bool p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.x");
 		}

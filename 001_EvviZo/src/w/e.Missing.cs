@@ -133,11 +133,6 @@ namespace w
 			throw new System.NotSupportedException("w.e.xgd");
 		}
 
-		internal static void xig(int pet_id)
-		{
-			throw new System.NotSupportedException("w.e.xig");
-		}
-
 		internal static void xih(string text)
 		{
 			throw new System.NotSupportedException("w.e.xih");
