@@ -136,11 +136,11 @@ namespace EvviZo
 				return;
 			}
 
-			// mut is cleared and given only this code before willShowVacData runs, so the data
-			// shown belongs to this record alone.
+			// mut is cleared and given only this code, then the pet's vaccines are read again for
+			// the lookup below.
 			mut.Clear();
 			mut.Add(vvpCode);
-			willShowVacData();
+			LoadVaccineHistory();
 			// ===> 証明書発行メッセージを表示する
 			DataRow[] dr = mup.Select((string)global::g.kk.anna() + Convert.ToString(vvpCode));
 			if (dr.Length > 0)
@@ -179,7 +179,7 @@ namespace EvviZo
 				return;
 			}
 			//① デザイン・印刷設定
-			willShowVacData();
+			LoadVaccineHistory();
 			createHeartGuardFirstSettingToolStripMenuItem(vvpCode);
 		}
 
@@ -305,10 +305,10 @@ namespace EvviZo
 			if (!global::w.e.CheckLicense(true))
 				return;
 
-			// muz holds the current code because willShowFilariaData and the lookup below read it
-			// rather than the argument.
+			// muz holds the current code; the pet's filaria records are read again for the lookup
+			// below.
 			muz = phpCode;
-			willShowFilariaData();
+			LoadFilariaHistory();
 			// ===> 証明書発行メッセージを表示する
 			DataRow[] dr = muu.Select((string)global::g.kk.anul() + Convert.ToString(muz));
 			if (dr.Length > 0)
@@ -340,7 +340,7 @@ namespace EvviZo
 				return;
 			}
 
-			willShowFilariaData();
+			LoadFilariaHistory();
 
 			//① デザイン・印刷設定
 			createHeartGuardFirstSettingToolStripMenuItemFilaria(phpCode);

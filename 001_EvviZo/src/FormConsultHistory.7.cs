@@ -543,7 +543,7 @@ namespace EvviZo
 
         private void FilariaReload_Click(object sender, EventArgs e)
         {
-            RefreshFilariaList();
+            LoadFilariaHistory();
         }
 
         private void ReservedAction2(int value)

@@ -289,7 +289,7 @@ namespace EvviZo
 				if (flag)
 				{
 					dialogFilariaAddEdit.Visible = false;
-					wN(num);
+					filariaCertificateSettingToolStripMenuItem(num);
 				}
 			}
 			catch (System.Exception ex)
@@ -366,7 +366,7 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int num = Conversions.ToInteger(control.Tag);
-				wN(num);
+				filariaCertificateSettingToolStripMenuItem(num);
 			}
 		}
 

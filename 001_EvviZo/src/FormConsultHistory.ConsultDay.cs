@@ -64,10 +64,10 @@ namespace EvviZo
 					c(command);
 					gq(command);
 					F(command);
-					mup = new DataTable();
-					muu = new DataTable();
-					mva = new DataTable();
-					mvc = new DataTable();
+					mup.Clear();
+					muu.Clear();
+					mva.Clear();
+					mvc.Clear();
 					b(command);
 					Q(command);
 					__n7902699be42c8a8e46fbbb45(command);
@@ -90,6 +90,26 @@ namespace EvviZo
 				karte.Append(wq(historyId, false));
 			}
 			dailyWebBrowser.DocumentText = karte.ToString();
+		}
+
+		// The prints of a vaccine or filaria record (certificate setting, label, consult certificate,
+		// memo) offered under its print button; the one chosen goes to the record's print with its
+		// print kind (mxi, mxk, mxj, mxl).
+		private void ShowPreventionPrintMenu(Control button, Action<string> print)
+		{
+			if (preventionPrintMenu != null)
+			{
+				preventionPrintMenu.Dispose();
+			}
+			preventionPrintMenu = new ContextMenuStrip();
+			string[] kinds = new string[] { mxi, mxk, mxj, mxl };
+			string[] captions = new string[] { "証明書設定", "ラベル印刷", "診察証明書", "メモ" };
+			for (int i = 0; i < kinds.Length; i++)
+			{
+				string kind = kinds[i];
+				preventionPrintMenu.Items.Add(captions[i]).Click += (sender, e) => print(kind);
+			}
+			preventionPrintMenu.Show(button, new System.Drawing.Point(0, button.Height));
 		}
 
 		// Gives the pet a consult on the day (K makes it when the day has none) and shows it.

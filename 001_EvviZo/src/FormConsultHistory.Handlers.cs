@@ -1099,6 +1099,28 @@ namespace EvviZo
 		{
 		}
 
+		private void vaPrintButton_Click(object sender, EventArgs e)
+		{
+			int code = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(vaPrintButton.Tag);
+			ShowPreventionPrintMenu(vaPrintButton, kind => createVaccinePrint(kind, code));
+		}
+
+		private void vaDelButton_Click(object sender, EventArgs e)
+		{
+			RemoveHistoryItem((string)global::g.kk.andl(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+		}
+
+		private void fiPrintButton_Click(object sender, EventArgs e)
+		{
+			int code = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(fiPrintButton.Tag);
+			ShowPreventionPrintMenu(fiPrintButton, kind => createFilariaPrint(kind, code));
+		}
+
+		private void fiDelButton_Click(object sender, EventArgs e)
+		{
+			RemoveHistoryItem((string)global::g.kk.anpv(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+		}
+
 		private void vaNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
 			DropDownSelectDataNonePvnt dropDown = new DropDownSelectDataNonePvnt(vaNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, vaNewDropDownButton.Height - 2)), "");

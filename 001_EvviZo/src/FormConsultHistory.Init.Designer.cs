@@ -491,6 +491,14 @@ namespace EvviZo
 		private DropDownButton vaNewDropDownButton;
 		private DropDownButton nomiDropDownButton;
 		private DropDownButton fiDropDownButton;
+		private Button vaEditButton;
+		private Button vaPrintButton;
+		private Button vaDelButton;
+		private Button fiEditButton;
+		private Button fiShowButton;
+		private Button fiReloadButton;
+		private Button fiPrintButton;
+		private Button fiDelButton;
 		private Panel imageDataPanel;
 		private Panel imageDataPanelC;
 		private Panel imageDataPagePanel;
@@ -1087,6 +1095,14 @@ namespace EvviZo
 			vaNewDropDownButton = new DropDownButton();
 			nomiDropDownButton = new DropDownButton();
 			fiDropDownButton = new DropDownButton();
+			vaEditButton = new Button();
+			vaPrintButton = new Button();
+			vaDelButton = new Button();
+			fiEditButton = new Button();
+			fiShowButton = new Button();
+			fiReloadButton = new Button();
+			fiPrintButton = new Button();
+			fiDelButton = new Button();
 			imageDataPanel = new Panel();
 			FooterPanel2 = new Panel();
 			SaveButton2 = new Button();
@@ -4994,6 +5010,78 @@ namespace EvviZo
 			fiDropDownButton.UseVisualStyleBackColor = true;
 			fiDropDownButton.MouseClick += fiDropDownButton_MouseClick;
 			// 
+			// vaEditButton
+			// 
+			vaEditButton.Location = new Point(1124, 5628);
+			vaEditButton.Name = "vaEditButton";
+			vaEditButton.Size = new Size(90, 26);
+			vaEditButton.Text = "編集";
+			vaEditButton.UseVisualStyleBackColor = true;
+			vaEditButton.Click += VaccineEdit_Click;
+			// 
+			// vaPrintButton
+			// 
+			vaPrintButton.Location = new Point(1220, 5628);
+			vaPrintButton.Name = "vaPrintButton";
+			vaPrintButton.Size = new Size(90, 26);
+			vaPrintButton.Text = "印刷";
+			vaPrintButton.UseVisualStyleBackColor = true;
+			vaPrintButton.Click += vaPrintButton_Click;
+			// 
+			// vaDelButton
+			// 
+			vaDelButton.Location = new Point(1316, 5628);
+			vaDelButton.Name = "vaDelButton";
+			vaDelButton.Size = new Size(90, 26);
+			vaDelButton.Text = "削除";
+			vaDelButton.UseVisualStyleBackColor = true;
+			vaDelButton.Click += vaDelButton_Click;
+			// 
+			// fiEditButton
+			// 
+			fiEditButton.Location = new Point(1412, 5628);
+			fiEditButton.Name = "fiEditButton";
+			fiEditButton.Size = new Size(90, 26);
+			fiEditButton.Text = "編集";
+			fiEditButton.UseVisualStyleBackColor = true;
+			fiEditButton.Click += FilariaEdit_Click;
+			// 
+			// fiShowButton
+			// 
+			fiShowButton.Location = new Point(1508, 5628);
+			fiShowButton.Name = "fiShowButton";
+			fiShowButton.Size = new Size(90, 26);
+			fiShowButton.Text = "表示";
+			fiShowButton.UseVisualStyleBackColor = true;
+			fiShowButton.Click += FilariaShow_Click;
+			// 
+			// fiReloadButton
+			// 
+			fiReloadButton.Location = new Point(1604, 5628);
+			fiReloadButton.Name = "fiReloadButton";
+			fiReloadButton.Size = new Size(90, 26);
+			fiReloadButton.Text = "再表示";
+			fiReloadButton.UseVisualStyleBackColor = true;
+			fiReloadButton.Click += FilariaReload_Click;
+			// 
+			// fiPrintButton
+			// 
+			fiPrintButton.Location = new Point(1700, 5628);
+			fiPrintButton.Name = "fiPrintButton";
+			fiPrintButton.Size = new Size(90, 26);
+			fiPrintButton.Text = "印刷";
+			fiPrintButton.UseVisualStyleBackColor = true;
+			fiPrintButton.Click += fiPrintButton_Click;
+			// 
+			// fiDelButton
+			// 
+			fiDelButton.Location = new Point(1796, 5628);
+			fiDelButton.Name = "fiDelButton";
+			fiDelButton.Size = new Size(90, 26);
+			fiDelButton.Text = "削除";
+			fiDelButton.UseVisualStyleBackColor = true;
+			fiDelButton.Click += fiDelButton_Click;
+			// 
 			// imageDataPanel
 			// 
 			imageDataPanel.Controls.Add(imageDataPanelB);
@@ -5667,6 +5755,14 @@ namespace EvviZo
 			Controls.Add(vaNewDropDownButton);
 			Controls.Add(nomiDropDownButton);
 			Controls.Add(fiDropDownButton);
+			Controls.Add(vaEditButton);
+			Controls.Add(vaPrintButton);
+			Controls.Add(vaDelButton);
+			Controls.Add(fiEditButton);
+			Controls.Add(fiShowButton);
+			Controls.Add(fiReloadButton);
+			Controls.Add(fiPrintButton);
+			Controls.Add(fiDelButton);
 			Controls.Add(imageDataPanel);
 			Controls.Add(datetimeGrid);
 			Controls.Add(oneGrid);

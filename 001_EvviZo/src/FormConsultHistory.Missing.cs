@@ -655,12 +655,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.Q");
 		}
 
-		// .7.cs:546
-		private void RefreshFilariaList()
-		{
-			throw new NotSupportedException("FormConsultHistory.RefreshFilariaList");
-		}
-
 		// .10.cs:688
 		private void refreshList()
 		{
@@ -882,12 +876,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wi");
 		}
 
-		// .10.cs:311, .10.cs:343
-		private void willShowFilariaData()
-		{
-			throw new NotSupportedException("FormConsultHistory.willShowFilariaData");
-		}
-
 		// .10.cs:615, .10.cs:648
 		private void willShowKyotuData()
 		{
@@ -898,12 +886,6 @@ namespace EvviZo
 		private void willShowNomiData()
 		{
 			throw new NotSupportedException("FormConsultHistory.willShowNomiData");
-		}
-
-		// .10.cs:143, .10.cs:182
-		private void willShowVacData()
-		{
-			throw new NotSupportedException("FormConsultHistory.willShowVacData");
 		}
 
 		// .15.cs:304
@@ -928,12 +910,6 @@ namespace EvviZo
 		private void wm(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wm");
-		}
-
-		// .8.Designer.cs:292, .8.Designer.cs:369
-		private void wN(int p0)
-		{
-			throw new NotSupportedException("FormConsultHistory.wN");
 		}
 
 		// .15.cs:340
