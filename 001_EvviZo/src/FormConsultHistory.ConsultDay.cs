@@ -6,6 +6,7 @@ using System.IO;
 using System.Text;
 using System.Windows.Forms;
 using C1.Win.C1FlexGrid;
+using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
@@ -110,6 +111,36 @@ namespace EvviZo
 				preventionPrintMenu.Items.Add(captions[i]).Click += (sender, e) => print(kind);
 			}
 			preventionPrintMenu.Show(button, new System.Drawing.Point(0, button.Height));
+		}
+
+		// Enters a new comment on its day's consult (made when the day has none).
+		private bool AddConsultComment(DataSet_ConsultCommet comment)
+		{
+			try
+			{
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					SqlCommand command = connection.CreateCommand();
+					int historyId = GetHistoryId(comment.comment_date, command);
+					command.CommandText = "INSERT INTO " + global::w.ac.TBL_COMMENT + " (" + (string)global::g.kk.ahax() + ", " + (string)global::g.kk.apgm() + ", " + (string)global::g.kk.anru() + ", " + (string)global::g.kk.afvl() + ", " + (string)global::g.kk.acso() + ", " + (string)global::g.kk.anrv() + ", " + (string)global::g.kk.anrw() + ", " + (string)global::g.kk.anom() + ") VALUES (@history_id, @subject_idx, @subject, @comment, @anamnesis, @is_op, @is_anesthesia, @co_update)";
+					command.Parameters.AddWithValue("@history_id", historyId);
+					command.Parameters.AddWithValue("@subject_idx", comment.subject_idx);
+					command.Parameters.AddWithValue("@subject", comment.subject ?? "");
+					command.Parameters.AddWithValue("@comment", comment.comment ?? "");
+					command.Parameters.AddWithValue("@anamnesis", comment.anamnesis ?? "");
+					command.Parameters.AddWithValue("@is_op", comment.is_op ? 1 : 0);
+					command.Parameters.AddWithValue("@is_anesthesia", comment.is_anesthesia ? 1 : 0);
+					command.Parameters.AddWithValue("@co_update", DateAndTime.Now.ToString((string)global::g.kk.zfl()));
+					command.ExecuteNonQuery();
+				}
+				return true;
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return false;
+			}
 		}
 
 		// Gives the pet a consult on the day (K makes it when the day has none) and shows it.

@@ -71,7 +71,8 @@ namespace EvviZo
 		private System.Data.DataTable myo;
 		private System.Data.DataTable nag;
 		private System.Data.DataTable myn;
-		private System.Data.DataTable mwr;
+		// The comment edit reads the pet's comments (mwv) under this name.
+		private System.Data.DataTable mwr { get { return mwv; } }
 		private static int mux;
 		private DataSet_Vital mtc;
 		private string mxt;

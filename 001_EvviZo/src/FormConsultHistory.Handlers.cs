@@ -499,6 +499,28 @@ namespace EvviZo
 
 		private void eQ(object sender, EventArgs e)
 		{
+			// The comment (consultation record) of the day shown, beside the comment panel: edited
+			// when the day has one, else added.
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = wqv();
+			System.Data.DataRow[] comments = mwv == null ? new System.Data.DataRow[0] : mwv.Select((string)global::g.kk.ahbi() + " = '" + date.Replace("'", "''") + "'");
+			if (comments.Length > 0)
+			{
+				if (EditConsultComment(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(comments[0][0])))
+				{
+					F(mta.w, date);
+				}
+				return;
+			}
+			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(date, mta.w);
+			dialog.ShowDialog(this);
+			if (dialog.is_registered && AddConsultComment(dialog.co_ds))
+			{
+				F(mta.w, date);
+			}
 		}
 
 		private void ekarteAddConsultButton_Click(object sender, EventArgs e)
@@ -969,6 +991,10 @@ namespace EvviZo
 
 		private void nbb(object sender, EventArgs e)
 		{
+			// Clears the last-day check's days and treatment kind.
+			FromLastDays.Text = "";
+			ToLastDays.Text = "";
+			LastTreatmentType.Text = "";
 		}
 
 		private void nbu(object sender, EventArgs e)
@@ -1386,6 +1412,53 @@ namespace EvviZo
 
 		private void wi(object sender, KeyPressEventArgs e)
 		{
+			// Enter in the keyword box filters as the filter button does.
+			if (e.KeyChar == (char)Keys.Enter)
+			{
+				e.Handled = true;
+				y5(BFilter, EventArgs.Empty);
+			}
+		}
+
+		private void BDelete_Click(object sender, EventArgs e)
+		{
+			// Deletes the consult of the day shown, after its own confirmation.
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string date = wqv();
+			using (DialogConsultHistoryDelete confirm = new DialogConsultHistoryDelete(date))
+			{
+				if (confirm.ShowDialog(this) != DialogResult.Yes)
+				{
+					return;
+				}
+			}
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					command.CommandText = "DELETE FROM " + global::w.ac.TBL_CONSULT_HISTORY + " WHERE gairai_id = @pet_id AND consult_day = @consult_day";
+					command.Parameters.AddWithValue("@pet_id", mta.w);
+					command.Parameters.AddWithValue("@consult_day", date);
+					command.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			ShowConsultDay(date);
+		}
+
+		private void BRecheck_Click(object sender, EventArgs e)
+		{
+			// The karte of the day shown is read again.
+			ShowConsultDay(wqv());
 		}
 
 		private void wq(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)

@@ -4558,6 +4558,7 @@ namespace EvviZo
 			withEventsField_BRecheck.Name = "BRecheck";
 			withEventsField_BRecheck.Size = new Size(90, 26);
 			withEventsField_BRecheck.Text = "b recheck";
+			withEventsField_BRecheck.Click += BRecheck_Click;
 			withEventsField_BRecheck.UseVisualStyleBackColor = true;
 			// 
 			// VIPCheck
@@ -4574,6 +4575,7 @@ namespace EvviZo
 			withEventsField_BDelete.Size = new Size(90, 26);
 			withEventsField_BDelete.Text = "削除";
 			withEventsField_BDelete.UseVisualStyleBackColor = true;
+			withEventsField_BDelete.Click += BDelete_Click;
 			// 
 			// BCopy
 			// 
