@@ -145,14 +145,51 @@ namespace EvviZo
 
 		private void BtnDetail_Clicked(object sender, EventArgs e)
 		{
+			// The pet's visits and hospitalizations, with their edit, in their dialog; the ward list
+			// is read again after it.
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			using (DialogReceptionHistory dialog = new DialogReceptionHistory(mta.aam, mta.w))
+			{
+				dialog.ShowDialog(this);
+			}
+			BtnReload_Clicked(sender, e);
 		}
 
 		private void BtnKarte_Clicked(object sender, EventArgs e)
 		{
+			// The karte of the day the chosen hospitalization began.
+			System.Data.DataRow row = SelectedListRow(GrdByoto);
+			if (row != null)
+			{
+				ShowConsultDay(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.agqe()]));
+			}
 		}
 
 		private void BtnReload_Clicked(object sender, EventArgs e)
 		{
+			// The pet's hospitalizations in the ward list.
+			System.Data.DataTable hosp = new System.Data.DataTable();
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					command.CommandText = "SELECT * FROM " + global::w.ac.TBL_HOSP + " WHERE gairai_id = @pet_id";
+					command.Parameters.AddWithValue("@pet_id", mta.w);
+					hosp.Load(command.ExecuteReader());
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			FillListGrid(GrdByoto, hosp);
+			c1FlexGridByoto_SelChange(GrdByoto, e);
 		}
 
 		private void Btn_Clicked(object sender, EventArgs e)
@@ -166,6 +203,33 @@ namespace EvviZo
 
 		private void ButtonDeleteByoto_Click(object sender, EventArgs e)
 		{
+			// Deletes the chosen hospitalization (its first column is its id).
+			System.Data.DataRow row = SelectedListRow(GrdByoto);
+			if (row == null || !global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			if (MessageBox.Show("選択した入院を削除しますか？", "入院の削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+			{
+				return;
+			}
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					command.CommandText = "DELETE FROM " + global::w.ac.TBL_HOSP + " WHERE " + row.Table.Columns[0].ColumnName + " = @hosp_id";
+					command.Parameters.AddWithValue("@hosp_id", row[0]);
+					command.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("入院を削除できませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			BtnReload_Clicked(sender, e);
 		}
 
 		private void ButtonDetailRep_Click(object sender, EventArgs e)
@@ -229,6 +293,8 @@ namespace EvviZo
 
 		private void ButtonKirokuKakunin_Click(object sender, EventArgs e)
 		{
+			// The medical record of the day shown, in its dialog.
+			ekarteMedRecAddButton_Click(sender, e);
 		}
 
 		private void ButtonWeightHistory_Click(object sender, EventArgs e)
@@ -288,6 +354,7 @@ namespace EvviZo
 
 		private void GrdByoto_KeyUp(object sender, KeyEventArgs e)
 		{
+			ListGridKeyUp(e, BtnDetail_Clicked, ButtonDeleteByoto_Click);
 		}
 
 		private void GrdKI_KeyUp(object sender, KeyEventArgs e)
@@ -414,6 +481,9 @@ namespace EvviZo
 
 		private void c1FlexGridByoto_SelChange(object sender, EventArgs e)
 		{
+			bool chosen = SelectedListRow(GrdByoto) != null;
+			btnDeleteByoto.Enabled = chosen;
+			btnKarteByoto.Enabled = chosen;
 		}
 
 		private void c1FlexGridKI_SelChange(object sender, EventArgs e)
@@ -1110,6 +1180,10 @@ namespace EvviZo
 			else if (tab.SelectedTab == tabRep)
 			{
 				btnReloadRep_Click(sender, e);
+			}
+			else if (tab.SelectedTab == tabByoto)
+			{
+				BtnReload_Clicked(sender, e);
 			}
 		}
 
