@@ -168,6 +168,8 @@ namespace EvviZo.Tests.Jobs
 		[InlineData("nkDelButton_Click", "nkDelButton")]
 		[InlineData("nyDelButton_Click", "nyDelButton")]
 		[InlineData("bkDelButton_Click", "bkDelButton")]
+		[InlineData("vaDelButton_Click", "vaDelButton")]
+		[InlineData("fiDelButton_Click", "fiDelButton")]
 		public void DeleteStopsAtTheItemTable(string handler, string button)
 		{
 			FormConsultHistory karte = OpenKarte();
@@ -176,6 +178,41 @@ namespace EvviZo.Tests.Jobs
 			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(karte, handler, delete, EventArgs.Empty));
 
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
+		}
+	
+		// Vaccine and filaria edit and show ask for the licence first, as do the prints chosen on
+		// their print menus; refused, no dialog of theirs opens.
+		[Theory]
+		[InlineData("vaEditButton", -1)]
+		[InlineData("fiEditButton", -1)]
+		[InlineData("fiShowButton", -1)]
+		[InlineData("vaPrintButton", 0)]
+		[InlineData("fiPrintButton", 3)]
+		public void VaccineAndFilariaAskForTheLicence(string button, int printItem)
+		{
+			FormConsultHistory karte = OpenKarte();
+			Control control = (Control)Reflect.Get(karte, button);
+			control.Tag = 3;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Reflect.Press(control);
+				if (printItem >= 0)
+				{
+					ContextMenuStrip menu = (ContextMenuStrip)Reflect.Get(karte, "preventionPrintMenu");
+					Assert.Equal(4, menu.Items.Count);
+					menu.Items[printItem].PerformClick();
+				}
+
+				Assert.Equal(new[] { "MessageBoxForm" }, closer.Seen.Select(f => f.GetType().Name));
+			}
+		}
+
+		// The filaria reload reads the pet's filaria records, whose table is in w.ac.
+		[Fact]
+		public void FilariaReloadStopsAtItsTable()
+		{
+			FormConsultHistory karte = OpenKarte();
+			Assert.Equal(new[] { WacStop }, Run(() => Reflect.Press(Reflect.Get(karte, "fiReloadButton"))));
 		}
 	}
 }

@@ -113,6 +113,108 @@ namespace EvviZo.Tests.Jobs
 			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
 		}
 
+		private const string WacStop = "The type initializer for 'App.Settings.AppConfig' threw an exception.";
+
+		// The karte as the program opens it for pet 7, showing a day.
+		private static FormConsultHistory OpenPetKarte()
+		{
+			MDIParentStart main;
+			FormConsultHistory karte = OpenKarte(out main);
+			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
+			Reflect.Set(pet, "w", 7);
+			Reflect.Set(karte, "mta", pet);
+			((Label)Reflect.Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";
+			return karte;
+		}
+
+		// Presses the control as the user does; returns the modal forms it opened.
+		private static List<Form> PressSeen(FormConsultHistory karte, string control)
+		{
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Reflect.Press(Reflect.Get(karte, control));
+				return closer.Seen;
+			}
+		}
+
+		private static string MessageOf(Form box)
+		{
+			return Convert.ToString(Reflect.Get(box, "msgbox_text"));
+		}
+
+		// The day alone, the day with the consults before it and the re-check read the day's karte,
+		// whose connection is in w.ac: the karte tells that stop as its own message.
+		[Theory]
+		[InlineData("dispOneRadio")]
+		[InlineData("dispHistoryRadio")]
+		[InlineData("BRecheck")]
+		public void ShowingTheDayStopsAtItsConnection(string control)
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			List<Form> seen = PressSeen(karte, control);
+
+			Assert.Equal(new[] { WacStop }, seen.Select(MessageOf));
+			Assert.Equal("2027/02/10", ((Label)Reflect.Get(karte, "ekarteConsultDateLabel")).Text);
+		}
+
+		// The viewer starts the linked viewer program for the pet when it is installed; its path is
+		// hidden text, so nothing starts and the karte stays as it was.
+		[Fact]
+		public void ViewerStartsNothingWithoutItsProgram()
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			Assert.Empty(PressSeen(karte, "ekarteViewerButton"));
+			Assert.Equal(Cursors.Default, karte.Cursor);
+		}
+
+		// Comment, consult delete, ward detail and delete, and the record check each ask for the
+		// licence first; refused, no dialog of theirs opens.
+		[Theory]
+		[InlineData("HistoryButton9")]
+		[InlineData("BDelete")]
+		[InlineData("btnDetailByoto")]
+		[InlineData("ButtonKirokuKakunin")]
+		public void KarteButtonsAskForTheLicence(string control)
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			List<Form> seen = PressSeen(karte, control);
+
+			Assert.Equal(new[] { "MessageBoxForm" }, seen.Select(f => f.GetType().Name));
+		}
+
+		// The ward list reads the pet's hospitalizations, whose table is in w.ac.
+		[Fact]
+		public void WardReloadStopsAtTheHospitalizations()
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			Assert.Equal(new[] { WacStop }, PressSeen(karte, "btnReloadByoto").Select(MessageOf));
+		}
+
+		[Fact]
+		public void LastDayClearEmptiesTheLastDayCheck()
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			((TextBox)Reflect.Get(karte, "FromLastDays")).Text = "3";
+			((TextBox)Reflect.Get(karte, "LastTreatmentType")).Text = "注射";
+			Reflect.Press(Reflect.Get(karte, "BLastDayCheckClear"));
+
+			Assert.Equal("", ((TextBox)Reflect.Get(karte, "FromLastDays")).Text);
+			Assert.Equal("", ((TextBox)Reflect.Get(karte, "LastTreatmentType")).Text);
+		}
+
+		// Enter in the keyword box opens the filter as its button does.
+		[Fact]
+		public void KeywordEnterOpensTheFilter()
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			TextBox keyword = (TextBox)Reflect.Get(karte, "txt_FilterKeyword");
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Reflect.Call(keyword, "OnKeyPress", new KeyPressEventArgs((char)Keys.Enter));
+				Assert.Contains(closer.Seen, f => f is DialogEkarteHistoryFilter);
+			}
+		}
+
 		// Shows the dialog as its karte button does, works it once it is up, and closes it.
 		private static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen)
 		{
