@@ -1035,7 +1035,8 @@ namespace EvviZo
 		// .6.cs:126, .6.cs:165, .8.Designer.cs:632, .8.Designer.cs:677
 		private void wqk()
 		{
-			throw new NotSupportedException("FormConsultHistory.wqk");
+			// The day shown is read again, as the exam entries do after a save (.15.cs F).
+			ShowConsultDay(wqv());
 		}
 
 		// .9.cs:508
