@@ -1,9 +1,12 @@
 using System;
+using System.Collections.Generic;
 using System.Data;
 using System.Data.SqlClient;
 using System.IO;
+using System.Text;
 using System.Windows.Forms;
 using C1.Win.C1FlexGrid;
+using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
@@ -23,6 +26,120 @@ namespace EvviZo
 			if (mta != null)
 			{
 				F(mta.w, date);
+			}
+		}
+
+		// Reads the pet's karte and shows the day: the consult of the day alone, or with the consults
+		// before it (dispHistoryRadio), newest first. The tables of the consults shown (SOAP, treatment,
+		// exams, comments, prevention) are read on one connection, the exam lists show them, and each
+		// consult is drawn by wq for the screen (not for print).
+		private void F(int petId, string date)
+		{
+			ekarteConsultDateLabel.Text = date;
+			List<int> shown = new List<int>();
+			try
+			{
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					SqlCommand command = connection.CreateCommand();
+					command.CommandText = "SELECT " + (string)global::g.kk.ahax() + " FROM " + global::w.ac.TBL_CONSULT_HISTORY + " WHERE gairai_id = @pet_id AND consult_day " + (dispOneRadio.Checked ? "=" : "<=") + " @consult_day ORDER BY consult_day DESC";
+					command.Parameters.AddWithValue("@pet_id", petId);
+					command.Parameters.AddWithValue("@consult_day", date);
+					using (SqlDataReader reader = command.ExecuteReader())
+					{
+						while (reader.Read())
+						{
+							shown.Add(Conversions.ToInteger(reader[0]));
+						}
+					}
+					command.Parameters.Clear();
+					a(command, shown);
+					x(command, shown);
+					c(command, shown);
+					wq(command, shown);
+					nak(command, shown);
+					wq(command);
+					nak(command);
+					x(command);
+					c(command);
+					gq(command);
+					F(command);
+					mup.Clear();
+					muu.Clear();
+					mva.Clear();
+					mvc.Clear();
+					b(command);
+					Q(command);
+					__n7902699be42c8a8e46fbbb45(command);
+					W(command);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			FillListGrid(fkGrid, mvi);
+			FillListGrid(nkGrid, mvk);
+			FillListGrid(nyGrid, mvm);
+			FillListGrid(bkGrid, mvq);
+			wtn();
+			StringBuilder karte = new StringBuilder();
+			foreach (int historyId in shown)
+			{
+				karte.Append(wq(historyId, false));
+			}
+			dailyWebBrowser.DocumentText = karte.ToString();
+		}
+
+		// The prints of a vaccine or filaria record (certificate setting, label, consult certificate,
+		// memo) offered under its print button; the one chosen goes to the record's print with its
+		// print kind (mxi, mxk, mxj, mxl).
+		private void ShowPreventionPrintMenu(Control button, Action<string> print)
+		{
+			if (preventionPrintMenu != null)
+			{
+				preventionPrintMenu.Dispose();
+			}
+			preventionPrintMenu = new ContextMenuStrip();
+			string[] kinds = new string[] { mxi, mxk, mxj, mxl };
+			string[] captions = new string[] { "証明書設定", "ラベル印刷", "診察証明書", "メモ" };
+			for (int i = 0; i < kinds.Length; i++)
+			{
+				string kind = kinds[i];
+				preventionPrintMenu.Items.Add(captions[i]).Click += (sender, e) => print(kind);
+			}
+			preventionPrintMenu.Show(button, new System.Drawing.Point(0, button.Height));
+		}
+
+		// Enters a new comment on its day's consult (made when the day has none).
+		private bool AddConsultComment(DataSet_ConsultCommet comment)
+		{
+			try
+			{
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					SqlCommand command = connection.CreateCommand();
+					int historyId = GetHistoryId(comment.comment_date, command);
+					command.CommandText = "INSERT INTO " + global::w.ac.TBL_COMMENT + " (" + (string)global::g.kk.ahax() + ", " + (string)global::g.kk.apgm() + ", " + (string)global::g.kk.anru() + ", " + (string)global::g.kk.afvl() + ", " + (string)global::g.kk.acso() + ", " + (string)global::g.kk.anrv() + ", " + (string)global::g.kk.anrw() + ", " + (string)global::g.kk.anom() + ") VALUES (@history_id, @subject_idx, @subject, @comment, @anamnesis, @is_op, @is_anesthesia, @co_update)";
+					command.Parameters.AddWithValue("@history_id", historyId);
+					command.Parameters.AddWithValue("@subject_idx", comment.subject_idx);
+					command.Parameters.AddWithValue("@subject", comment.subject ?? "");
+					command.Parameters.AddWithValue("@comment", comment.comment ?? "");
+					command.Parameters.AddWithValue("@anamnesis", comment.anamnesis ?? "");
+					command.Parameters.AddWithValue("@is_op", comment.is_op ? 1 : 0);
+					command.Parameters.AddWithValue("@is_anesthesia", comment.is_anesthesia ? 1 : 0);
+					command.Parameters.AddWithValue("@co_update", DateAndTime.Now.ToString((string)global::g.kk.zfl()));
+					command.ExecuteNonQuery();
+				}
+				return true;
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return false;
 			}
 		}
 

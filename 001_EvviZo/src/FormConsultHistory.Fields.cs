@@ -21,20 +21,21 @@ namespace EvviZo
 		private bool muo;
 		private w.x CurrentKarte;
 		private System.Windows.Forms.ContextMenuStrip mxb;
-		private System.Data.DataTable muu;
-		private System.Data.DataTable mvc;
+		private System.Windows.Forms.ContextMenuStrip preventionPrintMenu;
+		private System.Data.DataTable muu = new System.Data.DataTable();
+		private System.Data.DataTable mvc = new System.Data.DataTable();
 		private System.Windows.Forms.WebBrowser mxh;
 		private static int msu;
 		private System.Threading.Thread mye;
 		private int naf;
-		private System.Data.DataTable mup;
+		private System.Data.DataTable mup = new System.Data.DataTable();
 		private System.Data.DataTable mvk;
 		private System.Collections.Generic.List<object> myb;
 		private bool[] mzp;
 		private System.Data.DataTable myl;
 		private C1.Win.C1SuperTooltip.C1SuperTooltip nah;
 		private C1.Win.C1SuperTooltip.C1SuperTooltip mvr;
-		private System.Data.DataTable mva;
+		private System.Data.DataTable mva = new System.Data.DataTable();
 		private System.Data.DataTable mvm;
 		private System.Data.DataTable mvq;
 		private System.Data.DataTable mwa;
@@ -70,7 +71,8 @@ namespace EvviZo
 		private System.Data.DataTable myo;
 		private System.Data.DataTable nag;
 		private System.Data.DataTable myn;
-		private System.Data.DataTable mwr;
+		// The comment edit reads the pet's comments (mwv) under this name.
+		private System.Data.DataTable mwr { get { return mwv; } }
 		private static int mux;
 		private DataSet_Vital mtc;
 		private string mxt;
@@ -88,7 +90,7 @@ namespace EvviZo
 		private static int muf;
 		private string mxp;
 		private System.Collections.Generic.List<w.h> mww;
-		private System.Collections.Generic.List<int> mut;
+		private System.Collections.Generic.List<int> mut = new System.Collections.Generic.List<int>();
 		private int muz;
 		private int mvh;
 		private System.Data.DataTable dataTableB;
@@ -122,7 +124,8 @@ namespace EvviZo
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
 		internal w.a Settings;
-		private System.Data.DataTable TemplateTable;
+		// The drawing pieces read the karte's templates (mzl) and its SOAP rows (myl) under these names.
+		private System.Data.DataTable TemplateTable { get { return mzl; } }
 		private System.Delegate myf;
 		private C1.Win.C1FlexGrid.C1FlexGrid mwz;
 		private object myj;
@@ -131,7 +134,7 @@ namespace EvviZo
 		private string myy;
 		private string mzd;
 		private string mzj;
-		private System.Data.DataTable ConsultItemTable;
+		private System.Data.DataTable ConsultItemTable { get { return myl; } }
 		private System.Data.DataTable ConsultSummaryTable;
 		private string MultiRecordPrefix;
 		private string BlockMarkerC;
