@@ -5,22 +5,22 @@ Namespace Global.Resources
     Friend NotInheritable Class pcm4091
         Friend Shared ReadOnly Property injhdr_id() As String
             Get
-                Return "injhdr_id"
+                Return "fila_id"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_disp_order() As String
             Get
-                Return "injhdr_disp_order"
+                Return "disp_order"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_kind() As String
             Get
-                Return "injhdr_kind"
+                Return "pet_kind"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_no_visit() As String
             Get
-                Return "injhdr_no_visit"
+                Return "no_visit_flg"
             End Get
         End Property
         Friend Shared ReadOnly Property DialogPvntFilariaAddEdit() As String
@@ -95,27 +95,27 @@ Namespace Global.Resources
         End Property
         Friend Shared ReadOnly Property injhdr_dagname() As String
             Get
-                Return "injhdr_dagname"
+                Return "fila_name"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_injectflg() As String
             Get
-                Return "injhdr_injectflg"
+                Return "inject_flg"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_intervals() As String
             Get
-                Return "injhdr_intervals"
+                Return "intervals"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_nextday_type() As String
             Get
-                Return "injhdr_nextday_type"
+                Return "nextday_type"
             End Get
         End Property
         Friend Shared ReadOnly Property injhdr_rcode() As String
             Get
-                Return "injhdr_rcode"
+                Return "ryokin_no"
             End Get
         End Property
         Friend Shared ReadOnly Property item1() As String
