@@ -24,7 +24,7 @@ Partial Class DialogImgSmallGrpAddEdit
         End Property
         Friend Shared ReadOnly Property CAT_ID() As String
             Get
-                Return "disp_order = "
+                Return "disp_order <> "
             End Get
         End Property
     End Class

@@ -297,8 +297,8 @@ Partial Public Class DialogPvntVaccine
             Me.c1fg_vac.RemoveItem()
         Next
 
-        ' Every vaccine is loaded, and rows outside the chosen kind and category are only hidden.
-        ' That way drag renumbering covers the whole table.
+        ' Every vaccine is loaded, and rows outside the chosen category are only hidden. That way
+        ' drag renumbering covers the whole table.
         For Each r As DataRow In n_dt_mst_pvnt_vaccine.Select(Nothing, COL_SORT_NO)
             Dim v1 As Integer = CInt(r.Item(COL_VACCINE_ID))
             Dim v2 As String = CStr(r.Item(COL_VACCINE_NAME))
@@ -311,9 +311,9 @@ Partial Public Class DialogPvntVaccine
             ' Non-numeric schedules, DBNull included, show as an empty cell.
             Dim v9 As String = If(IsNumeric(r.Item(OTHER_TIME_SCHEDULE)), CStr(r.Item(OTHER_TIME_SCHEDULE)), "")
 
-            ' Element order must match the grid's column layout; the empty strings hold those
-            ' columns' positions.
-            Dim de_items() As Object = {"", v1, v2, v3, v4, v7, v5, v6, v8, "", v9}
+            ' Element order must match the grid's column layout; the empty string holds the fixed
+            ' column. The table has no kind, so each vaccine is listed under the chosen kind.
+            Dim de_items() As Object = {"", v1, v2, v3, v4, v7, v5, v6, v8, cbbx_kind.Text, v9}
             c1fg_vac.AddItem(de_items)
         Next
 

@@ -69,7 +69,7 @@ Partial Public Class FormImgCategory
                     If large_cds.Count = 1 Then
                         lg_cd_in = BaseInfo.COL_in4_LargeGroupCode & large_cds(0)
                     Else
-                        lg_cd_in = BaseInfo.COL_in4_LargeGroupCode & " IN "
+                        lg_cd_in = SCol_LgCode & " IN ("
                         For i As Integer = 0 To large_cds.Count - 1
                             lg_cd_in = lg_cd_in & If(i = 0, "", BaseInfo.CONJ_OR) & large_cds(i)
                         Next
@@ -92,7 +92,7 @@ Partial Public Class FormImgCategory
                         If small_cds.Count = 1 Then
                             sm_cd_in = BaseInfo.COL_in4_SmallGroupCode & small_cds(0)
                         Else
-                            sm_cd_in = BaseInfo.COL_in4_SmallGroupCode & " IN "
+                            sm_cd_in = SCol_MdCode & " IN ("
                             For i As Integer = 0 To small_cds.Count - 1
                                 sm_cd_in = sm_cd_in & If(i = 0, "", BaseInfo.CONJ_OR) & small_cds(i)
                             Next

@@ -258,6 +258,63 @@ Public Class GeneralMasterTests
         Assert.Equal({"1|1|胸部", "2|2|腹部"}, RowTexts("SELECT img_large_grp_id, img_category_id, img_large_grp FROM MST_IMG_LARGE_GRP ORDER BY img_large_grp_id"))
     End Sub
 
+    ''' <summary>Deleting a category with two large groups takes both groups with it.</summary>
+    <Fact>
+    Public Sub ImgCategory_DeletesACategoryWithItsLargeGroups()
+        Sql("DELETE FROM MST_IMG_CATEGORY; DELETE FROM MST_IMG_LARGE_GRP; DELETE FROM MST_IMG_SMALL_GRP; DELETE FROM MST_IMG_OTHER_GRP")
+        Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1), (2, N'エコー', 2)")
+        Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0), (2, 1, N'腹部', 2, 0), (3, 2, N'心臓', 3, 0)")
+        Dim left As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormImgCategory)(Sub(f)
+                                                   Dim categories = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_category")
+                                                   categories.Row = categories.Rows.Fixed
+                                                   Press(f, "btn_category_delete")
+                                                   left = String.Join("|", Box(Of DataTable)(f, "dt_category").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("img_category")))) & "|" &
+                                                       String.Join("|", Box(Of DataTable)(f, "dt_large_grp").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("img_large_grp"))))
+                                                   f.Close()
+                                               End Sub)
+            d.Answers.Enqueue(DialogResult.OK)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_Etc2_Click")
+            Assert.Empty(d.Errors)
+        End Using
+        Assert.Equal("エコー|心臓", left)
+    End Sub
+
+    ''' <summary>Editing a small group keeps its own name, and refuses a name taken by another one.</summary>
+    <Fact>
+    Public Sub ImgCategory_EditsASmallGroupRefusingATakenName()
+        Sql("DELETE FROM MST_IMG_CATEGORY; DELETE FROM MST_IMG_LARGE_GRP; DELETE FROM MST_IMG_SMALL_GRP; DELETE FROM MST_IMG_OTHER_GRP")
+        Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1)")
+        Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0)")
+        Sql("INSERT INTO MST_IMG_SMALL_GRP (img_small_grp_id, img_large_grp_id, img_small_grp, disp_order, delete_flag) VALUES (1, 1, N'肺野', 1, 0), (2, 1, N'心陰影', 2, 0)")
+        Dim names As String = Nothing, results As New List(Of DialogResult)
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            Dim typed As New Queue(Of String)({"肺野", "心陰影", "肺門"})
+            d.On(Of ValdaVik.FormImgCategory)(Sub(f)
+                                                   ' Each edit closes with OK, and the small grid then stops at its hidden code column (W.ap).
+                                                   Assert.ThrowsAny(Of InvalidCastException)(Sub() Press(f, "btn_small_grp_edit"))
+                                                   Assert.ThrowsAny(Of InvalidCastException)(Sub() Press(f, "btn_small_grp_edit"))
+                                                   names = String.Join("|", Box(Of DataTable)(f, "dt_small_grp").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("img_small_grp"))))
+                                                   f.Close()
+                                               End Sub)
+            d.On(Of ValdaVik.DialogImgSmallGrpAddEdit)(Sub(a)
+                                                            Do While typed.Count > 0 AndAlso a.DialogResult = DialogResult.None
+                                                                Box(Of TextBox)(a, "tbx_small_grp").Text = typed.Dequeue()
+                                                                Press(a, "btn_ok")
+                                                            Loop
+                                                            results.Add(a.DialogResult)
+                                                        End Sub)
+            d.Answers.Enqueue(DialogResult.OK)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_Etc2_Click")
+            Assert.Equal({"MessageBoxForm|登録エラー|心陰影 は既に登録されています。"}, d.Messages.Take(1))
+        End Using
+        Assert.Equal("OK|OK", String.Join("|", results))
+        Assert.Equal("肺門|心陰影", names)
+    End Sub
+
     <Fact>
     Public Sub Taboo_StopsAtItsMaster()
         Dim shown As Boolean

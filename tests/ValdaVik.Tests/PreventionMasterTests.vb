@@ -172,6 +172,29 @@ Public Class PreventionMasterTests
         Assert.Equal({"DHPPi|12|M|1", "Lepto|6|M|2", "Rabies|1|M|3"}, RowTexts("SELECT vaccine_name, period, period_unit, sort_no FROM MST_PVNT_VACCINE ORDER BY sort_no"))
     End Sub
 
+    ''' <summary>The vaccine list shows the vaccines of the chosen category under the chosen kind.</summary>
+    <Fact>
+    Public Sub Vaccines_ShowsTheChosenCategorysRows()
+        PetKinds()
+        Sql("DELETE FROM MST_PVNT_VACCINE")
+        Sql("INSERT INTO MST_PVNT_VACCINE (vaccine_id, vaccine_name, period, use_flg, period_unit, remarks, vactype, sort_no) VALUES (1, 'DHPPi', 12, 1, 'M', '', 1, 1), (2, 'Lepto', 6, 1, 'M', '', 2, 2)")
+        Dim shown As String() = Nothing
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntVaccine)(Sub(f)
+                                         Press(f, "btn_vac_pvnt")
+                                         f.Close()
+                                     End Sub)
+            d.On(Of DialogPvntVaccine)(Sub(v)
+                                           Dim grid = Member(Of C1FlexGrid)(v, "c1fg_vac")
+                                           shown = Enumerable.Range(grid.Rows.Fixed, grid.Rows.Count - grid.Rows.Fixed).Where(Function(r) grid.Rows(r).Visible).Select(Function(r) CStr(grid(r, "vaccine_name"))).ToArray()
+                                           v.Close()
+                                       End Sub)
+            d.RunHandler(main, "btn_YoyakuShochi2_Click")
+            Assert.Empty(Origins(d))
+        End Using
+        Assert.Equal({"DHPPi"}, shown)
+    End Sub
+
     ''' <summary>The antibody checks: the SELECTs are hidden and the dialog's catch shows the error; the
     ''' pet kind filter no longer fails on an empty column name, and the list, which the hidden SELECT left
     ''' without columns, stops while the dialog loads.</summary>
