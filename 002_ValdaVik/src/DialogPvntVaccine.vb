@@ -94,7 +94,7 @@ Partial Public Class DialogPvntVaccine
             BuildVaccineData()
         End If
 
-        ' Selects the first visible row, since hidden rows of other kinds or categories can come
+        ' Selects the first visible row, since hidden rows of other categories can come
         ' first.
         For n As Integer = c1fg_vac.Rows.Fixed To c1fg_vac.Rows.Count - 1
             If c1fg_vac.Rows(n).Visible Then
