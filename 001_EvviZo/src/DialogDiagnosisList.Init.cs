@@ -29,8 +29,6 @@ namespace EvviZo
 			this.c1fg_anicom = new C1.Win.C1FlexGrid.C1FlexGrid();
 			this.cbbx_anicom = new ComboBox();
 			this.Label1 = new Label();
-			this.m_tbxDiagnosis1 = new TextBox();
-			this.m_tbxDiagnosis2 = new TextBox();
 			this.pnl_diagnosislist.SuspendLayout();
 			this.C1DockingTab1.SuspendLayout();
 			this.C1DockingTabPage1.SuspendLayout();
@@ -122,20 +120,6 @@ namespace EvviZo
 			this.Label1.Location = new System.Drawing.Point(12, 856);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
-			//
-			// m_tbxDiagnosis1
-			//
-			this.m_tbxDiagnosis1.Location = new System.Drawing.Point(118, 856);
-			this.m_tbxDiagnosis1.Name = "m_tbxDiagnosis1";
-			this.m_tbxDiagnosis1.Size = new System.Drawing.Size(160, 23);
-			this.m_tbxDiagnosis1.TabIndex = 13;
-			//
-			// m_tbxDiagnosis2
-			//
-			this.m_tbxDiagnosis2.Location = new System.Drawing.Point(284, 856);
-			this.m_tbxDiagnosis2.Name = "m_tbxDiagnosis2";
-			this.m_tbxDiagnosis2.Size = new System.Drawing.Size(160, 23);
-			this.m_tbxDiagnosis2.TabIndex = 14;
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
 			//
@@ -144,8 +128,6 @@ namespace EvviZo
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(820, 891);
-			this.Controls.Add(this.m_tbxDiagnosis2);
-			this.Controls.Add(this.m_tbxDiagnosis1);
 			this.Controls.Add(this.Label1);
 			this.Controls.Add(this.cbbx_anicom);
 			this.Controls.Add(this.c1fg_anicom);
@@ -170,32 +152,116 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// 一般の診断名: ダブルクリックで選ぶ
 		private void c1fg_general_DoubleClick(object sender, EventArgs e)
 		{
+			ChooseDiagnosis(c1fg_general);
 		}
 
+		// 一般の分類: その分類の診断名を並べる
 		private void cbbx_general_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ShowDiagnoses(c1fg_general, dt_generalCategory, dt_generalDiagnosis, cbbx_general.SelectedIndex);
 		}
 
 		private void C1DockingTab1_SelectedIndexChanged(object sender, EventArgs e)
 		{
 		}
 
+		// アニコムの診断名: ダブルクリックで選ぶ
 		private void c1fg_anicom_DoubleClick(object sender, EventArgs e)
 		{
+			ChooseDiagnosis(c1fg_anicom);
 		}
 
+		// アニコムの分類: その分類の診断名を並べる
 		private void cbbx_anicom_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ShowDiagnoses(c1fg_anicom, dt_anicomCategory, dt_anicomDiagnosis, cbbx_anicom.SelectedIndex);
 		}
 
+		// 分類を並び順に箱へ入れ、アニコムの診断名のときはアニコムの一覧を開く
 		private void DialogDiagnosisList_Shown(object sender, EventArgs e)
 		{
+			ShowCategories(cbbx_general, dt_generalCategory);
+			ShowCategories(cbbx_anicom, dt_anicomCategory);
+			C1DockingTab1.SelectedIndex = m_isAnicom ? 1 : 0;
 		}
 
+		// OK: 選んだ診断名 (ダブルクリックで選んでいなければ一覧の選択行) を入力欄へ書く
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			if (ResultText1 == "")
+			{
+				C1.Win.C1FlexGrid.C1FlexGrid grid = C1DockingTab1.SelectedIndex == 1 ? c1fg_anicom : c1fg_general;
+				if (grid.Row >= grid.Rows.Fixed)
+				{
+					ResultText1 = Conversions.ToString(grid[grid.Row, grid.Cols.Fixed]);
+				}
+			}
+			if (ResultText1 != "")
+			{
+				m_tbxDiagnosis1.Text = ResultText1;
+			}
+			if (m_tbxDiagnosis2 != null && ResultText2 != "")
+			{
+				m_tbxDiagnosis2.Text = ResultText2;
+			}
+			DialogResult = DialogResult.OK;
+		}
+
+		private static DataRow[] SortedRows(DataTable table, string filter)
+		{
+			return table.Columns.Contains("sort_no") ? table.Select(filter, "sort_no") : table.Select(filter);
+		}
+
+		private static void ShowCategories(ComboBox box, DataTable categories)
+		{
+			box.Items.Clear();
+			foreach (DataRow row in SortedRows(categories, ""))
+			{
+				box.Items.Add(Conversions.ToString(row["category_name"]));
+			}
+			if (box.Items.Count > 0)
+			{
+				box.SelectedIndex = 0;
+			}
+		}
+
+		private static void ShowDiagnoses(C1.Win.C1FlexGrid.C1FlexGrid grid, DataTable categories, DataTable diagnoses, int index)
+		{
+			grid.Rows.Count = grid.Rows.Fixed;
+			if (index < 0)
+			{
+				return;
+			}
+			object category_no = SortedRows(categories, "")[index]["category_no"];
+			foreach (DataRow row in SortedRows(diagnoses, "category_no = " + Conversions.ToString(category_no)))
+			{
+				grid.AddItem(new object[] { row["disp_name"] }, grid.Rows.Count, grid.Cols.Fixed);
+			}
+		}
+
+		// 選んだ行の診断名: 入力欄が二つのときは一つ目、二つ目の順に入り、揃えば (一つのときはすぐに) OK
+		private void ChooseDiagnosis(C1.Win.C1FlexGrid.C1FlexGrid grid)
+		{
+			if (grid.Row < grid.Rows.Fixed)
+			{
+				return;
+			}
+			string name = Conversions.ToString(grid[grid.Row, grid.Cols.Fixed]);
+			if (m_tbxDiagnosis2 != null && ResultText1 != "")
+			{
+				ResultText2 = name;
+			}
+			else
+			{
+				ResultText1 = name;
+			}
+			if (m_tbxDiagnosis2 == null || ResultText2 != "")
+			{
+				btn_ok_Click(btn_ok, EventArgs.Empty);
+			}
 		}
 	}
 }

@@ -9,9 +9,9 @@ namespace EvviZo
 		{
 			this.components = new System.ComponentModel.Container();
 			this._Panel1 = new System.Windows.Forms.Panel();
-			this._btn_no = new System.Windows.Forms.Button();
+			this.btn_no = new System.Windows.Forms.Button();
 			this._btn_ok = new System.Windows.Forms.Button();
-			this._btn_yes = new System.Windows.Forms.Button();
+			this.btn_yes = new System.Windows.Forms.Button();
 			this._pbx_icon = new System.Windows.Forms.PictureBox();
 			this._lbl_msg = new System.Windows.Forms.Label();
 			this._btn_dummy = new System.Windows.Forms.Button();
@@ -42,6 +42,7 @@ namespace EvviZo
 			this._btn_ok.Size = new Size(90, 28);
 			this._btn_ok.TabIndex = 2;
 			this._btn_ok.Text = "OK";
+			this._btn_ok.DialogResult = DialogResult.OK;
 			this._btn_ok.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_ok);
 			//

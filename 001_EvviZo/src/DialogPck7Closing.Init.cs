@@ -192,6 +192,7 @@ namespace EvviZo
 			this.btn_ok.Size = new Size(110, 36);
 			this.btn_ok.TabIndex = 17;
 			this.btn_ok.Text = "OK";
+			this.btn_ok.DialogResult = System.Windows.Forms.DialogResult.OK;
 			this.btn_ok.UseVisualStyleBackColor = true;
 			this.Panel1.Controls.Add(this.btn_ok);
 			//

@@ -8,24 +8,24 @@ namespace EvviZo
 		private void InitializeComponent()
 		{
 			this.components = new System.ComponentModel.Container();
-			this._btn_ok = new System.Windows.Forms.Button();
-			this._btn_cancel = new System.Windows.Forms.Button();
+			this.btn_ok = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
 			this._Label1 = new System.Windows.Forms.Label();
 			this._Label2 = new System.Windows.Forms.Label();
 			this._Label3 = new System.Windows.Forms.Label();
 			this._Label4 = new System.Windows.Forms.Label();
 			this._Label5 = new System.Windows.Forms.Label();
 			this._Label6 = new System.Windows.Forms.Label();
-			this._tbx_service = new System.Windows.Forms.TextBox();
-			this._tbx_use = new System.Windows.Forms.TextBox();
+			this.tbx_service = new System.Windows.Forms.TextBox();
+			this.tbx_use = new System.Windows.Forms.TextBox();
 			this._lbl_cur = new System.Windows.Forms.Label();
 			this._lbl_add = new System.Windows.Forms.Label();
 			this._lbl_subtotal = new System.Windows.Forms.Label();
 			this._lbl_total = new System.Windows.Forms.Label();
 			this._Label7 = new System.Windows.Forms.Label();
-			this._tbx_service_back = new System.Windows.Forms.TextBox();
+			this.tbx_service_back = new System.Windows.Forms.TextBox();
 			this._lbl_service = new System.Windows.Forms.Label();
-			this._tbx_use_back = new System.Windows.Forms.TextBox();
+			this.tbx_use_back = new System.Windows.Forms.TextBox();
 			this._lbl_use = new System.Windows.Forms.Label();
 			this._lbl_warn = new System.Windows.Forms.Label();
 			this._Label8 = new System.Windows.Forms.Label();

@@ -9,13 +9,13 @@ namespace EvviZo
 		{
 			this.components = new System.ComponentModel.Container();
 			this._Panel1 = new System.Windows.Forms.Panel();
-			this._btn_cancel = new System.Windows.Forms.Button();
-			this._btn_force_contine = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
+			this.btn_force_contine = new System.Windows.Forms.Button();
 			this._pbx_icon = new System.Windows.Forms.PictureBox();
 			this._lbl_msg1 = new System.Windows.Forms.Label();
 			this._btn_dummy = new System.Windows.Forms.Button();
 			this._lbl_msg2 = new System.Windows.Forms.Label();
-			this._cbx_force_contine = new System.Windows.Forms.CheckBox();
+			this.cbx_force_contine = new System.Windows.Forms.CheckBox();
 			this._lbl_msg3 = new System.Windows.Forms.Label();
 			this.SuspendLayout();
 			//

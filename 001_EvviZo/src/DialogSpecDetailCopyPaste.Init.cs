@@ -89,6 +89,7 @@ namespace EvviZo
 			this.btn_ok.Size = new Size(90, 28);
 			this.btn_ok.TabIndex = 2;
 			this.btn_ok.Text = "OK";
+			this.btn_ok.DialogResult = System.Windows.Forms.DialogResult.OK;
 			this.btn_ok.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_ok);
 			//

@@ -12,11 +12,11 @@ namespace EvviZo
 		{
 			this.components = new System.ComponentModel.Container();
 			this._Panel1 = new System.Windows.Forms.Panel();
-			this._btn_ok = new System.Windows.Forms.Button();
-			this._btn_cancel = new System.Windows.Forms.Button();
-			this._btn_today = new System.Windows.Forms.Button();
-			this._tbx_consult_date_dest = new System.Windows.Forms.TextBox();
-			this._btn_consult_date_dest_calendar = new System.Windows.Forms.Button();
+			this.btn_ok = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
+			this.btn_today = new System.Windows.Forms.Button();
+			this.tbx_consult_date_dest = new System.Windows.Forms.TextBox();
+			this.btn_consult_date_dest_calendar = new System.Windows.Forms.Button();
 			this._Label21 = new System.Windows.Forms.Label();
 			this._lbl_consult_date = new System.Windows.Forms.Label();
 			this._Label3 = new System.Windows.Forms.Label();

@@ -3955,6 +3955,7 @@ namespace EvviZo
 			this._btn_receipt.TabIndex = 345;
 			this._btn_receipt.Text = "receipt";
 			this._btn_receipt.UseVisualStyleBackColor = true;
+			this._btn_receipt.Click += new System.EventHandler(this.btn_print_receipt_Click);
 			this.Controls.Add(this._btn_receipt);
 			//
 			// btn_dummy
@@ -3985,6 +3986,7 @@ namespace EvviZo
 			this._btn_change_discount_by_spec.TabIndex = 348;
 			this._btn_change_discount_by_spec.Text = "change_discount_by_spec";
 			this._btn_change_discount_by_spec.UseVisualStyleBackColor = true;
+			this._btn_change_discount_by_spec.Click += new System.EventHandler(this.btn_change_discountmethod_Click);
 			this.Controls.Add(this._btn_change_discount_by_spec);
 			//
 			// tbx_discount_by_spec

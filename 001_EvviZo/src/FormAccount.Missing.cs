@@ -529,10 +529,11 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.woj");
 		}
 
-		// .7.Designer.cs:473
+		// .7.Designer.cs:473 (_cbbx_multi_payment_creditcardcorp SelectedIndexChanged): like the options of its payment group,
+		// the amounts of the pets' accounts again.
 		private void wms()
 		{
-			throw new NotSupportedException("FormAccount.wms");
+			OnRefreshEvent(kpf, EventArgs.Empty);
 		}
 
 		// .7.cs:723 (current balance)

@@ -800,6 +800,7 @@ namespace EvviZo
 			this._c1fg_searchlist.Location = new Point(8, 264);
 			this._c1fg_searchlist.Size = new Size(460, 220);
 			this._c1fg_searchlist.Name = "c1fg_searchlist";
+			this._c1fg_searchlist.Rows.Count = 1;
 			this._c1fg_searchlist.TabIndex = 2;
 			this._C1DockingTabPage3.Controls.Add(this._c1fg_searchlist);
 			//

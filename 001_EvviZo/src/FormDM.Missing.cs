@@ -294,11 +294,15 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.d");
 		}
 
-		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): PrintReport (.8.Designer.cs) prints a report already
-		// built, and no piece builds the DM report and hands it on, so this throws NotSupportedException.
+		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): the DM's report under its title, printed with the printer
+		// and paper the dialog chose (PrintReport, .8.Designer.cs). The writers of its text per DM type (WriteDmText) are
+		// the placeholders above.
 		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
 		{
-			throw new NotSupportedException("FormDM.DialogPrintSettingDm_End");
+			Cursor = Cursors.WaitCursor;
+			C1.C1Report.C1Report report = new C1.C1Report.C1Report();
+			report.ReportName = GetReportTitle();
+			PrintReport(setting, report, 0, 0);
 		}
 	}
 }

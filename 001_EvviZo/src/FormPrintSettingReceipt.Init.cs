@@ -12,19 +12,19 @@ namespace EvviZo
 		private void InitializeComponent()
 		{
 			this.components = new System.ComponentModel.Container();
-			this._btn_next = new System.Windows.Forms.Button();
-			this._btn_cancel = new System.Windows.Forms.Button();
+			this.btn_next = new System.Windows.Forms.Button();
+			this.btn_cancel = new System.Windows.Forms.Button();
 			this._pnl_spec = new System.Windows.Forms.Panel();
 			this._Label1 = new System.Windows.Forms.Label();
 			this._cbbx_sheettype = new System.Windows.Forms.ComboBox();
 			this._cbx_copies = new System.Windows.Forms.CheckBox();
 			this._pnl_receipt_no = new System.Windows.Forms.Panel();
 			this._Label2 = new System.Windows.Forms.Label();
-			this._tbx_receipt_no = new System.Windows.Forms.TextBox();
+			this.tbx_receipt_no = new System.Windows.Forms.TextBox();
 			this._pnl_deposit_withdrawal = new System.Windows.Forms.Panel();
 			this._pnl_proviso = new System.Windows.Forms.Panel();
 			this._Label3 = new System.Windows.Forms.Label();
-			this._cbbx_receipt_proviso = new System.Windows.Forms.ComboBox();
+			this.cbbx_receipt_proviso = new System.Windows.Forms.ComboBox();
 			this._pnl_normal = new System.Windows.Forms.Panel();
 			this.SuspendLayout();
 			//

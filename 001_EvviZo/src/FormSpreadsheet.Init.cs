@@ -24,6 +24,7 @@ namespace EvviZo
 
 		public FormSpreadsheet()
 		{
+			base.Load += new System.EventHandler(this.FormSpreadsheet_Load);
 			InitializeComponent();
 			JoinHandlers();
 			clearFlags();
@@ -43,6 +44,21 @@ namespace EvviZo
 			{
 				base.Dispose(disposing);
 			}
+		}
+
+		/// <summary>
+		/// The graph state is cleared on every Load, before the form is first shown.
+		/// </summary>
+		private void FormSpreadsheet_Load(object sender, System.EventArgs e)
+		{
+			clsGraph();
+		}
+
+		// The graph holds no series until a range of it is drawn.
+		private void clsGraph()
+		{
+			C1Chart1.ChartGroups[0].ChartData.SeriesList.Clear();
+			C1Chart1.Invalidate();
 		}
 
 		private void btn_home_Click(object sender, EventArgs e)

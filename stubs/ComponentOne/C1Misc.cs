@@ -115,10 +115,16 @@ namespace C1.Win.C1Chart
 		public bool Visible { get; set; } = true;
 	}
 
+	public class ChartDataSeriesCollection : List<ChartDataSeries> { }
+	public class ChartData { public ChartDataSeriesCollection SeriesList { get; } = new ChartDataSeriesCollection(); }
+	public class ChartGroup { public ChartData ChartData { get; } = new ChartData(); }
+	public class ChartGroupsCollection { private readonly ChartGroup[] groups = { new ChartGroup(), new ChartGroup() }; public ChartGroup this[int index] { get { return groups[index]; } } }
+
 	public class C1Chart : Control, ISupportInitialize
 	{
-		public C1Chart() { SetStyle(ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw, true); Series = new List<ChartDataSeries>(); TrendLines = new List<TrendLine>(); BackColor = Color.White; }
-		public List<ChartDataSeries> Series { get; private set; }
+		public C1Chart() { SetStyle(ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw, true); ChartGroups = new ChartGroupsCollection(); TrendLines = new List<TrendLine>(); BackColor = Color.White; }
+		public ChartGroupsCollection ChartGroups { get; private set; }
+		public List<ChartDataSeries> Series { get { return ChartGroups[0].ChartData.SeriesList; } }
 		public List<TrendLine> TrendLines { get; private set; }
 		public void BeginInit() { }
 		public void EndInit() { Invalidate(); }
