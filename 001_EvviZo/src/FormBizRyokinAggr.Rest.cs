@@ -124,6 +124,44 @@ namespace EvviZo
             lbl_result_cap.Text = tbx_begindate.Text + " ～ " + tbx_enddate.Text;
             c1fg_result.Rows.Count = c1fg_result.Rows.Fixed;
             c1fg_result_footer.Rows.Count = c1fg_result_footer.Rows.Fixed;
+            // The sales of the range, of the fee item chosen in the list (of every item when none is), counted and summed
+            // per pet or per owner, in the order of the owner's number or kana (as FormBizCustDataByRyokinNo picks them).
+            int row = c1fg_ryokin.Row;
+            string ryokin_no = row >= c1fg_ryokin.Rows.Fixed && row < c1fg_ryokin.Rows.Count ? Conversions.ToString(c1fg_ryokin[row, 0]) : "";
+            string keys = "C.customer_no, C.name_family, C.name_first" + (rbtn_aggr_by_pet.Checked ? ", P.PETID, P.PETNAME" : "");
+            string sql = "SELECT " + keys + ", SUM(D.QUANTITY) AS CNT, SUM(D.AMOUNT) AS AMOUNT"
+                + " FROM " + global::w.ac.TBL_SALES_DETAIL + " D JOIN " + global::w.ac.TBL_SALES + " S ON (S.SALES_ID = D.SALES_ID)"
+                + " JOIN " + global::w.ac.TBL_PETDATA + " P ON (S.PET_ID = P.PETID) JOIN " + global::w.ac.TBL_CUSTDATA + " C ON (C.customer_id = P.customer_id)"
+                + " WHERE S.SLIP_DATE >= @beginday AND S.SLIP_DATE <= @endday" + (ryokin_no != "" ? " AND D.RYOKIN_NO = @ryokin_no" : "")
+                + " GROUP BY " + keys
+                + " ORDER BY " + (rbtn_order_by_kana.Checked ? "MIN(C.name_family_kana), MIN(C.name_first_kana)" : "C.customer_no");
+            DataTable result = new DataTable();
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            {
+                adapter.SelectCommand.Parameters.AddWithValue("@beginday", tbx_begindate.Text);
+                adapter.SelectCommand.Parameters.AddWithValue("@endday", tbx_enddate.Text + " 23:59:59");
+                adapter.SelectCommand.Parameters.AddWithValue("@ryokin_no", ryokin_no);
+                adapter.Fill(result);
+            }
+            // One row per pet or owner; the footer sums the counts and the amounts.
+            c1fg_result.Cols.Count = result.Columns.Count;
+            c1fg_result_footer.Cols.Count = result.Columns.Count;
+            c1fg_result_footer.Rows.Count = c1fg_result_footer.Rows.Fixed + 1;
+            for (int c = 0; c < result.Columns.Count; c++)
+            {
+                c1fg_result.Cols[c].Name = result.Columns[c].ColumnName;
+                c1fg_result[0, c] = result.Columns[c].ColumnName;
+            }
+            decimal count = 0m;
+            decimal amount = 0m;
+            foreach (DataRow sale in result.Rows)
+            {
+                c1fg_result.AddItem(sale.ItemArray, c1fg_result.Rows.Count, 0);
+                count += Conversions.ToDecimal(sale["CNT"]);
+                amount += Conversions.ToDecimal(sale["AMOUNT"]);
+            }
+            c1fg_result_footer[c1fg_result_footer.Rows.Fixed, result.Columns.Count - 2] = count;
+            c1fg_result_footer[c1fg_result_footer.Rows.Fixed, result.Columns.Count - 1] = amount;
             show_page(1);
         }
 

@@ -677,9 +677,10 @@ namespace EvviZo {
             
         }
 
+        // Shown: the focus waits on the dummy button, as on the other screens.
         private void FormSales_Shown(object sender, global::System.EventArgs e)
         {
-            
+            btn_dummy.Focus();
         }
 
     }

@@ -184,6 +184,7 @@ namespace EvviZo
             this.btn_begindate.Name = "btn_begindate";
             this.btn_begindate.Size = new System.Drawing.Size(100, 30);
             this.btn_begindate.Text = "...";
+            this.btn_begindate.Click += new System.EventHandler(this.btn_begindate_Click);
             //
             // Panel2
             //
@@ -223,6 +224,7 @@ namespace EvviZo
             this.btn_aggr.Name = "btn_aggr";
             this.btn_aggr.Size = new System.Drawing.Size(100, 30);
             this.btn_aggr.Text = "集計";
+            this.btn_aggr.Click += new System.EventHandler(this.btn_aggr_Click);
             //
             // Label3
             //
