@@ -1,4 +1,5 @@
 using System;
+using System.Data;
 using System.Linq;
 using System.Windows.Forms;
 using C1.Win.C1FlexGrid;
@@ -54,7 +55,8 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// ポイント (the multi account's button, joined through its wrapper): the points go back into the spec and the bill.
+		// ポイント (the multi account's button, joined through its wrapper), then the dialog's OK (created through its
+		// wrapper): the points go back into the spec and the bill.
 		[Fact]
 		public void PointsGoBackIntoTheSpec()
 		{
@@ -66,7 +68,7 @@ namespace EvviZo.Tests.Jobs
 					if (!(f is DialogPoint)) return;
 					((TextBox)Reflect.Get(f, "tbx_service")).Text = "100";
 					((TextBox)Reflect.Get(f, "tbx_use")).Text = "30";
-					Reflect.Click(f, "btn_ok_Click");
+					Reflect.Press(Reflect.Get(f, "btn_ok"));
 				};
 				Press(screen, "_btn_multi_point");
 				Assert.Contains(closer.Seen, f => f is DialogPoint);
@@ -77,18 +79,23 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(-30, Reflect.Get(screen, "kta"));
 		}
 
-		// Receipt, deposit receipt and bill: their print settings lead to the print, whose report file lies in the
-		// resource folder w.ac names.
+		// Receipt (both its buttons), deposit receipt and bill: their print settings' 次へ leads to the print, whose report
+		// file lies in the resource folder w.ac names.
 		[Theory]
-		[InlineData("_btn_print_receipt", "btn_next_Click")]
-		[InlineData("_btn_print_receipt_withdrawal", "btn_next_Click")]
-		[InlineData("_btn_print_bill", "button_Click")]
-		public void PrintSettingLeadsToThePrint(string button, string next)
+		[InlineData("_btn_print_receipt")]
+		[InlineData("_btn_receipt")]
+		[InlineData("_btn_print_receipt_withdrawal")]
+		[InlineData("_btn_print_bill")]
+		public void PrintSettingLeadsToThePrint(string button)
 		{
 			FormAccount screen = Open().childFormAccount;
 			using (ModalCloser closer = new ModalCloser())
 			{
-				closer.OnSeen = f => { if (f is FormPrintSettingReceipt || f is FormPrintSettingBill) Reflect.Click(f, next); };
+				closer.OnSeen = f =>
+				{
+					if (f is FormPrintSettingReceipt) Reflect.Press(Reflect.Get(f, "btn_next"));
+					if (f is FormPrintSettingBill) Reflect.Click(f, "button_Click");
+				};
 				Exception stop = Assert.ThrowsAny<Exception>(() => Press(screen, button));
 				Assert.IsType<TypeInitializationException>(stop.InnerException);
 				Assert.Contains(closer.Seen, f => f is FormPrintSettingReceipt || f is FormPrintSettingBill);
@@ -127,6 +134,111 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(5, details.Rows.Count);
 			Assert.Equal("a", details[3, 0]);
 			Assert.Equal(300, details[4, 1]);
+		}
+
+		// 明細の写し with details: the copy dialog's OK closes it as confirmed.
+		[Fact]
+		public void CopyIsConfirmedWithOk()
+		{
+			FormAccount screen = Open().childFormAccount;
+			((C1FlexGrid)Reflect.Get(screen, "_c1fg_spec_detail")).AddItem(new object[] { "a", 1500 }, 1, 0);
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => { if (f is DialogSpecDetailCopyPaste) Reflect.Press(Reflect.Get(f, "btn_ok")); };
+				Press(screen, "_btn_copy_spec_detail");
+				Assert.Equal(DialogResult.OK, Assert.Single(closer.Seen).DialogResult);
+			}
+		}
+
+		// 傷病名 (the first of the pet insurance): the diagnosis list shows the names of the category chosen, and the name
+		// double-clicked goes into the box. Its masters' query is hidden text, so the test hands it the tables.
+		[Fact]
+		public void DiagnosisChosenFromTheListGoesIntoTheBox()
+		{
+			FormAccount screen = Open().childFormAccount;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f =>
+				{
+					if (!(f is DialogDiagnosisList)) return;
+					DataTable categories = (DataTable)Reflect.Get(f, "dt_generalCategory");
+					categories.Columns.Add("category_no", typeof(int));
+					categories.Columns.Add("category_name", typeof(string));
+					categories.Columns.Add("sort_no", typeof(int));
+					categories.Rows.Add(2, "皮膚", 2);
+					categories.Rows.Add(1, "消化器", 1);
+					DataTable names = (DataTable)Reflect.Get(f, "dt_generalDiagnosis");
+					names.Columns.Add("code", typeof(int));
+					names.Columns.Add("category_no", typeof(int));
+					names.Columns.Add("disp_name", typeof(string));
+					names.Columns.Add("sort_no", typeof(int));
+					names.Rows.Add(10, 1, "胃腸炎", 1);
+					names.Rows.Add(20, 2, "皮膚炎", 2);
+					names.Rows.Add(21, 2, "外耳炎", 1);
+					Reflect.Call(f, "OnShown", EventArgs.Empty);
+					((ComboBox)Reflect.Get(f, "cbbx_general")).SelectedIndex = 1;
+					C1FlexGrid list = (C1FlexGrid)Reflect.Get(f, "c1fg_general");
+					Assert.Equal(3, list.Rows.Count);
+					list.Row = 2;
+					Reflect.Call(list, "OnDoubleClick", EventArgs.Empty);
+				};
+				Press(screen, "_btn_diagnosis1_pf");
+				Assert.Equal(DialogResult.OK, Assert.Single(closer.Seen).DialogResult);
+			}
+			Assert.Equal("皮膚炎", ((TextBox)Reflect.Get(screen, "_tbx_diagnosis1_pf")).Text);
+		}
+
+		// 値引 by spec: the discount is entered as a rate instead of an amount, and back.
+		[Fact]
+		public void DiscountBySpecSwitchesItsMethod()
+		{
+			FormAccount screen = Open().childFormAccount;
+			bool before = (bool)Reflect.Get(screen, "ktn");
+			Press(screen, "_btn_change_discount_by_spec");
+			Assert.NotEqual(before, Reflect.Get(screen, "ktn"));
+		}
+
+		// The multi account's card company: the pets' amounts are counted again, as by its payment options.
+		[Fact]
+		public void MultiCardCompanyCountsTheAmountsAgain()
+		{
+			FormAccount screen = Open().childFormAccount;
+			Reflect.Set(screen, "kul", true);
+			Reflect.Set(screen, "kta", -1);
+			ComboBox corp = (ComboBox)Reflect.Get(screen, "_cbbx_multi_payment_creditcardcorp");
+			corp.Items.Add("VISA");
+			corp.SelectedIndex = 0;
+			Assert.Equal(Reflect.Call(screen, "wmb"), Reflect.Get(screen, "kta"));
+		}
+
+		// The accounting's own dialogs answer through their buttons (created through their wrappers): the consult day moved
+		// to the day typed (本日 writes it in the hidden date format), the card terminal's error continued past once its box
+		// is ticked, the insurance warning answered yes.
+		[Fact]
+		public void AccountDialogsAnswerThroughTheirButtons()
+		{
+			using (ModalCloser closer = new ModalCloser())
+			{
+				DialogSpecDetail_DateChange day = new DialogSpecDetail_DateChange("2026/01/05");
+				closer.OnSeen = f =>
+				{
+					((TextBox)Reflect.Get(f, "tbx_consult_date_dest")).Text = "2026/01/07";
+					Reflect.Press(Reflect.Get(f, "btn_ok"));
+				};
+				Assert.Equal(DialogResult.OK, day.ShowDialog());
+				Assert.Equal("2026/01/07", Reflect.Get(day, "m_consult_date_dest"));
+
+				DialogPosConnectionErr terminal = new DialogPosConnectionErr();
+				closer.OnSeen = f =>
+				{
+					((CheckBox)Reflect.Get(f, "cbx_force_contine")).Checked = true;
+					Reflect.Press(Reflect.Get(f, "btn_force_contine"));
+				};
+				Assert.Equal(DialogResult.OK, terminal.ShowDialog());
+
+				closer.OnSeen = f => Reflect.Press(Reflect.Get(f, "btn_yes"));
+				Assert.Equal(DialogResult.Yes, new DialogInsPfWarn().ShowDialog());
+			}
 		}
 
 		// 保険の計算結果: the plan code heads it compares are hidden text; its own warning follows.
