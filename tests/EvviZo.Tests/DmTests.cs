@@ -86,17 +86,42 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("5種混合", Field<Label>(dm, "_lbl_vac_medic").Text);
 		}
 
-		// Print: the DM print setting opens; its saved printer is read under a key from w.ac.
+		// 全送付 / 全不送付 on the list before any search: the empty list stays as it is.
 		[Fact]
-		public void PrintOpensTheDmPrintSetting()
+		public void SendAllOnTheEmptyListDoesNothing()
 		{
 			FormDM dm = Open();
+			Reflect.Press(Field<Button>(dm, "_btn_dm_send_all"));
+			Reflect.Press(Field<Button>(dm, "_btn_dm_notsend_all"));
+			Assert.Equal(1, Field<C1FlexGrid>(dm, "_c1fg_searchlist").Rows.Count);
+		}
+
+		// Print: the DM print setting opens and stops at its saved printer, read under a key from w.ac; its 印刷 then hands
+		// the DM's report to the print, whose setting key is in w.ac too.
+		[Fact]
+		public void PrintSettingsPrintReachesThePrint()
+		{
+			FormDM dm = Open();
+			Exception print = null;
 			using (ModalCloser closer = new ModalCloser())
 			{
+				closer.OnSeen = f =>
+				{
+					try
+					{
+						Reflect.Press(Reflect.Get(f, "btn_print"));
+					}
+					catch (Exception e)
+					{
+						print = e.InnerException;
+					}
+				};
 				List<Exception> stops = Reflect.Stops(() => Reflect.Press(Field<Button>(dm, "_btn_print_file_db")));
 				Assert.IsType<DialogPrintSettingDm>(Assert.Single(closer.Seen));
 				Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			}
+			Assert.IsType<TypeInitializationException>(print);
+			Assert.Contains("FormDM.PrintReport", print.StackTrace);
 		}
 	}
 }

@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Generic;
 using System.Windows.Forms;
 using EvviZo;
 using Xunit;
@@ -77,27 +78,46 @@ namespace EvviZo.Tests.Jobs
 		}
 
 		// ファイル出力 opens the closing check, whose check of today's sales stops at their table name (w.ac) and
-		// says so in its own message; cancelled, nothing is written.
+		// says so in its own message; its OK closes it and nothing is written.
 		[Fact]
 		public void FileOutputOpensTheClosingCheck()
 		{
 			FormSpreadsheet sheet = Open();
 			using (ModalCloser closer = new ModalCloser())
 			{
+				closer.OnSeen = f => { if (f is DialogPck7Closing) Reflect.Press(Reflect.Get(f, "btn_ok")); };
 				Reflect.Press(sheet.btn_output_file);
 				Assert.Equal(2, closer.Seen.Count);
-				Assert.IsType<DialogPck7Closing>(closer.Seen[0]);
+				Assert.Equal(DialogResult.OK, Assert.IsType<DialogPck7Closing>(closer.Seen[0]).DialogResult);
 				Assert.Equal("締め処理", closer.Seen[1].Text);
 			}
 		}
 
-		// 印刷: the spreadsheet's print setting reads its defaults from w.ac.
+		// 印刷: the spreadsheet's print setting opens and reads its saved printer under names from w.ac, and stops there;
+		// the program goes on when the dialog is collected (no type error of the dialog is raised again by its finalizer).
 		[Fact]
 		public void PrintReachesThePrintSetting()
 		{
 			FormSpreadsheet sheet = Open();
-			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(sheet.btn_print));
-			Assert.Contains("DialogPrintSettingSpreadSheet", stop.InnerException.Message);
+			using (ModalCloser closer = new ModalCloser())
+			{
+				List<Exception> stops = Reflect.Stops(() => Reflect.Press(sheet.btn_print));
+				Assert.IsType<DialogPrintSettingSpreadSheet>(Assert.Single(closer.Seen));
+				Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			}
+			GC.Collect();
+			GC.WaitForPendingFinalizers();
+		}
+
+		// Load clears the graph.
+		[Fact]
+		public void LoadClearsTheGraph()
+		{
+			FormSpreadsheet sheet = new FormSpreadsheet();
+			sheet.C1Chart1.ChartGroups[0].ChartData.SeriesList.Add(new C1.Win.C1Chart.ChartDataSeries());
+			Reflect.Call(sheet, "OnLoad", EventArgs.Empty);
+			Assert.Empty(sheet.C1Chart1.ChartGroups[0].ChartData.SeriesList);
+			sheet.Dispose();
 		}
 
 		// The sales menu's repeat-visit and fee-item analyses stay behind the data-analysis password, whose
