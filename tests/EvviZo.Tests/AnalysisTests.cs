@@ -56,5 +56,42 @@ namespace EvviZo.Tests.Jobs
 			}
 			Assert.Equal(Reflect.Mode("MODE_SPECLIST"), main.mode_prev);
 		}
+
+		// 料金項目別集計's 集計 (the screen the sales menu opens behind its password): the range's sales of the fee item,
+		// per pet, are read from w.ac's tables.
+		[Fact]
+		public void FeeItemAggregationReadsTheSales()
+		{
+			FormBizRyokinAggr screen = new FormBizRyokinAggr();
+			Reflect.Call(screen, "OnLoad", EventArgs.Empty);
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Reflect.Get(screen, "btn_aggr")));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+			Assert.False(((Label)Reflect.Get(screen, "lbl_date_warn")).Visible);
+			screen.Dispose();
+		}
+
+		// リピート分析: it opens on the year up to today; the start day is picked in the calendar; 集計 counts the pets'
+		// visits from the sales, whose table name is in w.ac.
+		[Fact]
+		public void RepeatAnalysisCountsTheVisitsFromTheSales()
+		{
+			FormBizRepeat screen = new FormBizRepeat();
+			Reflect.Call(screen, "OnLoad", EventArgs.Empty);
+			TextBox begin = (TextBox)Reflect.Get(screen, "tbx_dm_lastvisit_begindate");
+			Assert.Equal(DateTime.Today.AddYears(-1).AddDays(1), DateTime.Parse(begin.Text));
+			Assert.Equal(DateTime.Today.ToString("yyyy/MM/dd"), ((TextBox)Reflect.Get(screen, "tbx_enddate")).Text);
+			begin.Text = "";
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => Reflect.Press(Reflect.Get(f, "btn_ok"));
+				Reflect.Press(Reflect.Get(screen, "btn_begindate"));
+				Assert.IsType<FormCalendar>(Assert.Single(closer.Seen));
+			}
+			Assert.Equal(DateTime.Today, DateTime.Parse(begin.Text));
+
+			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Reflect.Get(screen, "btn_aggr")));
+			Assert.IsType<TypeInitializationException>(stop.InnerException);
+			screen.Dispose();
+		}
 	}
 }
