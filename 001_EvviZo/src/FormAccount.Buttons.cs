@@ -44,6 +44,13 @@ namespace EvviZo
 			}
 		}
 
+		// 未登録: the account of the unregistered customer, whose karte number is the placeholder of zeros as wide as the
+		// customer number (Accessors.SetPetId swaps it for the stored pet before the account is read).
+		private void btn_unregist_Click(object sender, EventArgs e)
+		{
+			RefreshSpecData(string.Format((string)global::g.kk.aboq() + Conversions.ToString(global::w.ag.GetCustNoDigit()) + (string)global::g.kk.abor(), 0) + (string)global::g.kk.arvy());
+		}
+
 		// ポイント
 		private void btn_point_Click(object sender, EventArgs e)
 		{

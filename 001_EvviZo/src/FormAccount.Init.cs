@@ -3853,6 +3853,7 @@ namespace EvviZo
 			this._btn_unregist.TabIndex = 334;
 			this._btn_unregist.Text = "unregist";
 			this._btn_unregist.UseVisualStyleBackColor = true;
+			this._btn_unregist.Click += new System.EventHandler(this.btn_unregist_Click);
 			this.Controls.Add(this._btn_unregist);
 			//
 			// Panel5

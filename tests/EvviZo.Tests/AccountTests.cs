@@ -281,11 +281,12 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(2, Reflect.Get(screen, "kuy"));
 		}
 
-		// Insurance setting (the insurer of the plan code) and a new sheet (its insurance data): each reads a table
-		// w.ac names.
+		// Insurance setting (the insurer of the plan code), a new sheet (its insurance data) and 未登録 (the stored pet
+		// of the unregistered customer's karte): each reads a table w.ac names.
 		[Theory]
 		[InlineData("_btn_ins_setting")]
 		[InlineData("_btn_add_spec")]
+		[InlineData("_btn_unregist")]
 		public void ButtonStopsAtTheTables(string button)
 		{
 			FormAccount screen = Open().childFormAccount;
