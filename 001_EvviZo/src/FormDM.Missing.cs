@@ -295,8 +295,8 @@ namespace EvviZo
 		}
 
 		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): the DM's report under its title, printed with the printer
-		// and paper the dialog chose (PrintReport, .8.Designer.cs). The writers of its text per DM type (WriteDmText) are
-		// the placeholders above.
+		// and paper the dialog chose (PrintReport, .8.Designer.cs), which reads its setting key from w.ac first. The text of
+		// each DM type (WriteDmText) has writers no piece holds (the placeholders above), so the report carries its title.
 		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
 		{
 			Cursor = Cursors.WaitCursor;
