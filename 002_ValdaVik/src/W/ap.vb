@@ -1399,12 +1399,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Com_Col() As String
-            Get
-                Return ResourceManager.GetString("Com_Col", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property CONFIRM1() As String
             Get
                 Return ResourceManager.GetString("CONFIRM1", resourceCulture)
@@ -7219,12 +7213,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Grid_Col() As String
-            Get
-                Return ResourceManager.GetString("Grid_Col", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property gsk() As String
             Get
                 Return ResourceManager.GetString("gsk", resourceCulture)
@@ -9670,18 +9658,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property InsertColumn28() As String
             Get
                 Return ResourceManager.GetString("InsertColumn28", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property InsPlanAlert() As String
-            Get
-                Return ResourceManager.GetString("InsPlanAlert", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property InsPlanAlertTitle() As String
-            Get
-                Return ResourceManager.GetString("InsPlanAlertTitle", resourceCulture)
             End Get
         End Property
 
@@ -13501,12 +13477,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property Pub_Msg() As String
-            Get
-                Return ResourceManager.GetString("Pub_Msg", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property qc() As String
             Get
                 Return ResourceManager.GetString("qc", resourceCulture)
@@ -13642,156 +13612,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property ss() As String
             Get
                 Return ResourceManager.GetString("ss", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_And() As String
-            Get
-                Return ResourceManager.GetString("Str_And", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Asterisk() As String
-            Get
-                Return ResourceManager.GetString("Str_Asterisk", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Comma() As String
-            Get
-                Return ResourceManager.GetString("Str_Comma", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_DelEnd() As String
-            Get
-                Return ResourceManager.GetString("Str_DelEnd", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_DetailCol2() As String
-            Get
-                Return ResourceManager.GetString("Str_DetailCol2", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_DetailCol3() As String
-            Get
-                Return ResourceManager.GetString("Str_DetailCol3", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_DetailCol4() As String
-            Get
-                Return ResourceManager.GetString("Str_DetailCol4", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Double() As String
-            Get
-                Return ResourceManager.GetString("Str_Double", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_EOL() As String
-            Get
-                Return ResourceManager.GetString("Str_EOL", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Equal() As String
-            Get
-                Return ResourceManager.GetString("Str_Equal", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_From() As String
-            Get
-                Return ResourceManager.GetString("Str_From", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_InsTbl() As String
-            Get
-                Return ResourceManager.GetString("Str_InsTbl", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_LAngle() As String
-            Get
-                Return ResourceManager.GetString("Str_LAngle", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Null() As String
-            Get
-                Return ResourceManager.GetString("Str_Null", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_OrderBy() As String
-            Get
-                Return ResourceManager.GetString("Str_OrderBy", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_RAngle() As String
-            Get
-                Return ResourceManager.GetString("Str_RAngle", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Select() As String
-            Get
-                Return ResourceManager.GetString("Str_Select", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_SET_ID() As String
-            Get
-                Return ResourceManager.GetString("Str_SET_ID", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_sp() As String
-            Get
-                Return ResourceManager.GetString("Str_sp", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_SQuart() As String
-            Get
-                Return ResourceManager.GetString("Str_SQuart", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_ValNext() As String
-            Get
-                Return ResourceManager.GetString("Str_ValNext", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_ValSep() As String
-            Get
-                Return ResourceManager.GetString("Str_ValSep", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Values() As String
-            Get
-                Return ResourceManager.GetString("Str_Values", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Where() As String
-            Get
-                Return ResourceManager.GetString("Str_Where", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property Str_Where_SET_ID() As String
-            Get
-                Return ResourceManager.GetString("Str_Where_SET_ID", resourceCulture)
             End Get
         End Property
 
