@@ -703,7 +703,7 @@ namespace EvviZo
 			this._btn_go_serachlist.Location = new Point(8, 24);
 			this._btn_go_serachlist.Size = new Size(110, 28);
 			this._btn_go_serachlist.Name = "btn_go_serachlist";
-			this._btn_go_serachlist.Text = "go_serachlist";
+			this._btn_go_serachlist.Text = "検索";
 			this._btn_go_serachlist.TabIndex = 0;
 			this._btn_go_serachlist.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage2.Controls.Add(this._btn_go_serachlist);
@@ -713,7 +713,7 @@ namespace EvviZo
 			this._btn_back_from_saerchsetting.Location = new Point(126, 24);
 			this._btn_back_from_saerchsetting.Size = new Size(110, 28);
 			this._btn_back_from_saerchsetting.Name = "btn_back_from_saerchsetting";
-			this._btn_back_from_saerchsetting.Text = "back_from_saerchsetting";
+			this._btn_back_from_saerchsetting.Text = "戻る";
 			this._btn_back_from_saerchsetting.TabIndex = 1;
 			this._btn_back_from_saerchsetting.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage2.Controls.Add(this._btn_back_from_saerchsetting);
@@ -724,7 +724,7 @@ namespace EvviZo
 			this._gbx_searchsetting.Size = new Size(480, 230);
 			this._gbx_searchsetting.AutoSize = false;
 			this._gbx_searchsetting.Name = "gbx_searchsetting";
-			this._gbx_searchsetting.Text = "searchsetting";
+			this._gbx_searchsetting.Text = "検索条件";
 			this._gbx_searchsetting.TabIndex = 2;
 			this._C1DockingTabPage2.Controls.Add(this._gbx_searchsetting);
 			//
@@ -734,7 +734,7 @@ namespace EvviZo
 			this._gbx_disp.Size = new Size(480, 230);
 			this._gbx_disp.AutoSize = false;
 			this._gbx_disp.Name = "gbx_disp";
-			this._gbx_disp.Text = "disp";
+			this._gbx_disp.Text = "表示";
 			this._gbx_disp.TabIndex = 3;
 			this._C1DockingTabPage2.Controls.Add(this._gbx_disp);
 			//
@@ -744,7 +744,7 @@ namespace EvviZo
 			this._gbx_pet_range.Size = new Size(480, 230);
 			this._gbx_pet_range.AutoSize = false;
 			this._gbx_pet_range.Name = "gbx_pet_range";
-			this._gbx_pet_range.Text = "pet_range";
+			this._gbx_pet_range.Text = "対象動物";
 			this._gbx_pet_range.TabIndex = 4;
 			this._C1DockingTabPage2.Controls.Add(this._gbx_pet_range);
 			//
@@ -754,7 +754,7 @@ namespace EvviZo
 			this._gbx_fila_petrange.Size = new Size(480, 230);
 			this._gbx_fila_petrange.AutoSize = false;
 			this._gbx_fila_petrange.Name = "gbx_fila_petrange";
-			this._gbx_fila_petrange.Text = "fila_petrange";
+			this._gbx_fila_petrange.Text = "対象動物";
 			this._gbx_fila_petrange.TabIndex = 5;
 			this._C1DockingTabPage2.Controls.Add(this._gbx_fila_petrange);
 			//
@@ -764,7 +764,7 @@ namespace EvviZo
 			this._gbx_target_cust.Size = new Size(480, 230);
 			this._gbx_target_cust.AutoSize = false;
 			this._gbx_target_cust.Name = "gbx_target_cust";
-			this._gbx_target_cust.Text = "target_cust";
+			this._gbx_target_cust.Text = "対象顧客";
 			this._gbx_target_cust.TabIndex = 6;
 			this._C1DockingTabPage2.Controls.Add(this._gbx_target_cust);
 			//
@@ -780,7 +780,7 @@ namespace EvviZo
 			this._btn_go_printsetting.Location = new Point(8, 24);
 			this._btn_go_printsetting.Size = new Size(110, 28);
 			this._btn_go_printsetting.Name = "btn_go_printsetting";
-			this._btn_go_printsetting.Text = "go_printsetting";
+			this._btn_go_printsetting.Text = "印刷設定";
 			this._btn_go_printsetting.TabIndex = 0;
 			this._btn_go_printsetting.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage3.Controls.Add(this._btn_go_printsetting);
@@ -790,7 +790,7 @@ namespace EvviZo
 			this._btn_back_from_searchlist.Location = new Point(126, 24);
 			this._btn_back_from_searchlist.Size = new Size(110, 28);
 			this._btn_back_from_searchlist.Name = "btn_back_from_searchlist";
-			this._btn_back_from_searchlist.Text = "back_from_searchlist";
+			this._btn_back_from_searchlist.Text = "戻る";
 			this._btn_back_from_searchlist.TabIndex = 1;
 			this._btn_back_from_searchlist.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage3.Controls.Add(this._btn_back_from_searchlist);
@@ -817,7 +817,7 @@ namespace EvviZo
 			this._gbx_printsetting_select_comment.Size = new Size(480, 230);
 			this._gbx_printsetting_select_comment.AutoSize = false;
 			this._gbx_printsetting_select_comment.Name = "gbx_printsetting_select_comment";
-			this._gbx_printsetting_select_comment.Text = "printsetting_select_comment";
+			this._gbx_printsetting_select_comment.Text = "コメント";
 			this._gbx_printsetting_select_comment.TabIndex = 0;
 			this._gbx_printsetting.Controls.Add(this._gbx_printsetting_select_comment);
 			//
@@ -827,7 +827,7 @@ namespace EvviZo
 			this._gbx_printsetting_select_type.Size = new Size(480, 230);
 			this._gbx_printsetting_select_type.AutoSize = false;
 			this._gbx_printsetting_select_type.Name = "gbx_printsetting_select_type";
-			this._gbx_printsetting_select_type.Text = "printsetting_select_type";
+			this._gbx_printsetting_select_type.Text = "印刷種類";
 			this._gbx_printsetting_select_type.TabIndex = 1;
 			this._gbx_printsetting.Controls.Add(this._gbx_printsetting_select_type);
 			//
@@ -837,7 +837,7 @@ namespace EvviZo
 			this._gbx_printsetting_select_range.Size = new Size(480, 230);
 			this._gbx_printsetting_select_range.AutoSize = false;
 			this._gbx_printsetting_select_range.Name = "gbx_printsetting_select_range";
-			this._gbx_printsetting_select_range.Text = "printsetting_select_range";
+			this._gbx_printsetting_select_range.Text = "印刷範囲";
 			this._gbx_printsetting_select_range.TabIndex = 2;
 			this._gbx_printsetting.Controls.Add(this._gbx_printsetting_select_range);
 			//
@@ -846,7 +846,7 @@ namespace EvviZo
 			this._btn_print_file_db.Location = new Point(8, 24);
 			this._btn_print_file_db.Size = new Size(110, 28);
 			this._btn_print_file_db.Name = "btn_print_file_db";
-			this._btn_print_file_db.Text = "print_file_db";
+			this._btn_print_file_db.Text = "実行";
 			this._btn_print_file_db.TabIndex = 0;
 			this._btn_print_file_db.UseVisualStyleBackColor = true;
 			this._gbx_printsetting_select_range.Controls.Add(this._btn_print_file_db);
@@ -856,7 +856,7 @@ namespace EvviZo
 			this._btn_back_from_printsetting.Location = new Point(126, 24);
 			this._btn_back_from_printsetting.Size = new Size(110, 28);
 			this._btn_back_from_printsetting.Name = "btn_back_from_printsetting";
-			this._btn_back_from_printsetting.Text = "back_from_printsetting";
+			this._btn_back_from_printsetting.Text = "戻る";
 			this._btn_back_from_printsetting.TabIndex = 1;
 			this._btn_back_from_printsetting.UseVisualStyleBackColor = true;
 			this._gbx_printsetting_select_range.Controls.Add(this._btn_back_from_printsetting);
@@ -875,7 +875,7 @@ namespace EvviZo
 			this._btn_home.Location = new Point(8, 24);
 			this._btn_home.Size = new Size(110, 28);
 			this._btn_home.Name = "btn_home";
-			this._btn_home.Text = "home";
+			this._btn_home.Text = "ホーム";
 			this._btn_home.TabIndex = 0;
 			this._btn_home.UseVisualStyleBackColor = true;
 			this._Panel1.Controls.Add(this._btn_home);
@@ -894,7 +894,7 @@ namespace EvviZo
 			this._btn_dm_user5.Location = new Point(8, 24);
 			this._btn_dm_user5.Size = new Size(110, 28);
 			this._btn_dm_user5.Name = "btn_dm_user5";
-			this._btn_dm_user5.Text = "dm_user5";
+			this._btn_dm_user5.Text = "ユーザー5";
 			this._btn_dm_user5.TabIndex = 0;
 			this._btn_dm_user5.UseVisualStyleBackColor = true;
 			this._pnl_dm_user5.Controls.Add(this._btn_dm_user5);
@@ -904,7 +904,7 @@ namespace EvviZo
 			this._btn_dm_user4.Location = new Point(8, 24);
 			this._btn_dm_user4.Size = new Size(110, 28);
 			this._btn_dm_user4.Name = "btn_dm_user4";
-			this._btn_dm_user4.Text = "dm_user4";
+			this._btn_dm_user4.Text = "ユーザー4";
 			this._btn_dm_user4.TabIndex = 0;
 			this._btn_dm_user4.UseVisualStyleBackColor = true;
 			this._pnl_dm_user4.Controls.Add(this._btn_dm_user4);
@@ -914,7 +914,7 @@ namespace EvviZo
 			this._btn_dm_user3.Location = new Point(8, 24);
 			this._btn_dm_user3.Size = new Size(110, 28);
 			this._btn_dm_user3.Name = "btn_dm_user3";
-			this._btn_dm_user3.Text = "dm_user3";
+			this._btn_dm_user3.Text = "ユーザー3";
 			this._btn_dm_user3.TabIndex = 0;
 			this._btn_dm_user3.UseVisualStyleBackColor = true;
 			this._pnl_dm_user3.Controls.Add(this._btn_dm_user3);
@@ -924,7 +924,7 @@ namespace EvviZo
 			this._btn_dm_user2.Location = new Point(8, 24);
 			this._btn_dm_user2.Size = new Size(110, 28);
 			this._btn_dm_user2.Name = "btn_dm_user2";
-			this._btn_dm_user2.Text = "dm_user2";
+			this._btn_dm_user2.Text = "ユーザー2";
 			this._btn_dm_user2.TabIndex = 0;
 			this._btn_dm_user2.UseVisualStyleBackColor = true;
 			this._pnl_dm_user2.Controls.Add(this._btn_dm_user2);
@@ -934,7 +934,7 @@ namespace EvviZo
 			this._btn_dm_user1.Location = new Point(8, 24);
 			this._btn_dm_user1.Size = new Size(110, 28);
 			this._btn_dm_user1.Name = "btn_dm_user1";
-			this._btn_dm_user1.Text = "dm_user1";
+			this._btn_dm_user1.Text = "ユーザー1";
 			this._btn_dm_user1.TabIndex = 0;
 			this._btn_dm_user1.UseVisualStyleBackColor = true;
 			this._pnl_dm_user1.Controls.Add(this._btn_dm_user1);
@@ -944,7 +944,7 @@ namespace EvviZo
 			this._btn_dm_unpaid.Location = new Point(8, 24);
 			this._btn_dm_unpaid.Size = new Size(110, 28);
 			this._btn_dm_unpaid.Name = "btn_dm_unpaid";
-			this._btn_dm_unpaid.Text = "dm_unpaid";
+			this._btn_dm_unpaid.Text = "未収金";
 			this._btn_dm_unpaid.TabIndex = 0;
 			this._btn_dm_unpaid.UseVisualStyleBackColor = true;
 			this._pnl_dm_unpaid_pickup.Controls.Add(this._btn_dm_unpaid);
@@ -963,7 +963,7 @@ namespace EvviZo
 			this._Label6.Location = new Point(8, 24);
 			this._Label6.Size = new Size(110, 20);
 			this._Label6.Name = "Label6";
-			this._Label6.Text = "Label6";
+			this._Label6.Text = "通常DM";
 			this._Label6.TabIndex = 0;
 			this._pnl_dm_normal.Controls.Add(this._Label6);
 			//
@@ -972,7 +972,7 @@ namespace EvviZo
 			this._btn_dm_normal_new.Location = new Point(126, 24);
 			this._btn_dm_normal_new.Size = new Size(110, 28);
 			this._btn_dm_normal_new.Name = "btn_dm_normal_new";
-			this._btn_dm_normal_new.Text = "dm_normal_new";
+			this._btn_dm_normal_new.Text = "新規検索";
 			this._btn_dm_normal_new.TabIndex = 1;
 			this._btn_dm_normal_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_normal.Controls.Add(this._btn_dm_normal_new);
@@ -982,7 +982,7 @@ namespace EvviZo
 			this._btn_dm_normal_searched.Location = new Point(244, 24);
 			this._btn_dm_normal_searched.Size = new Size(110, 28);
 			this._btn_dm_normal_searched.Name = "btn_dm_normal_searched";
-			this._btn_dm_normal_searched.Text = "dm_normal_searched";
+			this._btn_dm_normal_searched.Text = "前回検索結果";
 			this._btn_dm_normal_searched.TabIndex = 2;
 			this._btn_dm_normal_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_normal.Controls.Add(this._btn_dm_normal_searched);
@@ -1001,7 +1001,7 @@ namespace EvviZo
 			this._Label5.Location = new Point(8, 24);
 			this._Label5.Size = new Size(110, 20);
 			this._Label5.Name = "Label5";
-			this._Label5.Text = "Label5";
+			this._Label5.Text = "動物種別DM";
 			this._Label5.TabIndex = 0;
 			this._pnl_dm_kind.Controls.Add(this._Label5);
 			//
@@ -1010,7 +1010,7 @@ namespace EvviZo
 			this._btn_dm_kind_new.Location = new Point(126, 24);
 			this._btn_dm_kind_new.Size = new Size(110, 28);
 			this._btn_dm_kind_new.Name = "btn_dm_kind_new";
-			this._btn_dm_kind_new.Text = "dm_kind_new";
+			this._btn_dm_kind_new.Text = "新規検索";
 			this._btn_dm_kind_new.TabIndex = 1;
 			this._btn_dm_kind_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_kind.Controls.Add(this._btn_dm_kind_new);
@@ -1020,7 +1020,7 @@ namespace EvviZo
 			this._btn_dm_kind_searched.Location = new Point(244, 24);
 			this._btn_dm_kind_searched.Size = new Size(110, 28);
 			this._btn_dm_kind_searched.Name = "btn_dm_kind_searched";
-			this._btn_dm_kind_searched.Text = "dm_kind_searched";
+			this._btn_dm_kind_searched.Text = "前回検索結果";
 			this._btn_dm_kind_searched.TabIndex = 2;
 			this._btn_dm_kind_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_kind.Controls.Add(this._btn_dm_kind_searched);
@@ -1039,7 +1039,7 @@ namespace EvviZo
 			this._Label7.Location = new Point(8, 24);
 			this._Label7.Size = new Size(110, 20);
 			this._Label7.Name = "Label7";
-			this._Label7.Text = "Label7";
+			this._Label7.Text = "狂犬病DM";
 			this._Label7.TabIndex = 0;
 			this._pnl_dm_kyoken.Controls.Add(this._Label7);
 			//
@@ -1048,7 +1048,7 @@ namespace EvviZo
 			this._btn_dm_ky_issue_new.Location = new Point(8, 24);
 			this._btn_dm_ky_issue_new.Size = new Size(110, 28);
 			this._btn_dm_ky_issue_new.Name = "btn_dm_ky_issue_new";
-			this._btn_dm_ky_issue_new.Text = "dm_ky_issue_new";
+			this._btn_dm_ky_issue_new.Text = "新規検索";
 			this._btn_dm_ky_issue_new.TabIndex = 0;
 			this._btn_dm_ky_issue_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_ky_issue.Controls.Add(this._btn_dm_ky_issue_new);
@@ -1058,7 +1058,7 @@ namespace EvviZo
 			this._Label4.Location = new Point(126, 24);
 			this._Label4.Size = new Size(110, 20);
 			this._Label4.Name = "Label4";
-			this._Label4.Text = "Label4";
+			this._Label4.Text = "狂犬病交付一覧";
 			this._Label4.TabIndex = 1;
 			this._pnl_dm_kyoken.Controls.Add(this._Label4);
 			//
@@ -1067,7 +1067,7 @@ namespace EvviZo
 			this._btn_dm_ky_issue_searched.Location = new Point(126, 24);
 			this._btn_dm_ky_issue_searched.Size = new Size(110, 28);
 			this._btn_dm_ky_issue_searched.Name = "btn_dm_ky_issue_searched";
-			this._btn_dm_ky_issue_searched.Text = "dm_ky_issue_searched";
+			this._btn_dm_ky_issue_searched.Text = "前回検索結果";
 			this._btn_dm_ky_issue_searched.TabIndex = 1;
 			this._btn_dm_ky_issue_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_ky_issue.Controls.Add(this._btn_dm_ky_issue_searched);
@@ -1077,7 +1077,7 @@ namespace EvviZo
 			this._btn_dm_kyoken_new.Location = new Point(244, 24);
 			this._btn_dm_kyoken_new.Size = new Size(110, 28);
 			this._btn_dm_kyoken_new.Name = "btn_dm_kyoken_new";
-			this._btn_dm_kyoken_new.Text = "dm_kyoken_new";
+			this._btn_dm_kyoken_new.Text = "新規検索";
 			this._btn_dm_kyoken_new.TabIndex = 2;
 			this._btn_dm_kyoken_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_kyoken.Controls.Add(this._btn_dm_kyoken_new);
@@ -1087,7 +1087,7 @@ namespace EvviZo
 			this._btn_dm_kyoken_searched.Location = new Point(362, 24);
 			this._btn_dm_kyoken_searched.Size = new Size(110, 28);
 			this._btn_dm_kyoken_searched.Name = "btn_dm_kyoken_searched";
-			this._btn_dm_kyoken_searched.Text = "dm_kyoken_searched";
+			this._btn_dm_kyoken_searched.Text = "前回検索結果";
 			this._btn_dm_kyoken_searched.TabIndex = 3;
 			this._btn_dm_kyoken_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_kyoken.Controls.Add(this._btn_dm_kyoken_searched);
@@ -1106,7 +1106,7 @@ namespace EvviZo
 			this._Label3.Location = new Point(8, 24);
 			this._Label3.Size = new Size(110, 20);
 			this._Label3.Name = "Label3";
-			this._Label3.Text = "Label3";
+			this._Label3.Text = "ノミDM";
 			this._Label3.TabIndex = 0;
 			this._pnl_dm_nomi.Controls.Add(this._Label3);
 			//
@@ -1115,7 +1115,7 @@ namespace EvviZo
 			this._btn_dm_nomi_new.Location = new Point(126, 24);
 			this._btn_dm_nomi_new.Size = new Size(110, 28);
 			this._btn_dm_nomi_new.Name = "btn_dm_nomi_new";
-			this._btn_dm_nomi_new.Text = "dm_nomi_new";
+			this._btn_dm_nomi_new.Text = "新規検索";
 			this._btn_dm_nomi_new.TabIndex = 1;
 			this._btn_dm_nomi_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_nomi.Controls.Add(this._btn_dm_nomi_new);
@@ -1125,7 +1125,7 @@ namespace EvviZo
 			this._btn_dm_nomi_searched.Location = new Point(244, 24);
 			this._btn_dm_nomi_searched.Size = new Size(110, 28);
 			this._btn_dm_nomi_searched.Name = "btn_dm_nomi_searched";
-			this._btn_dm_nomi_searched.Text = "dm_nomi_searched";
+			this._btn_dm_nomi_searched.Text = "前回検索結果";
 			this._btn_dm_nomi_searched.TabIndex = 2;
 			this._btn_dm_nomi_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_nomi.Controls.Add(this._btn_dm_nomi_searched);
@@ -1144,7 +1144,7 @@ namespace EvviZo
 			this._Label2.Location = new Point(8, 24);
 			this._Label2.Size = new Size(110, 20);
 			this._Label2.Name = "Label2";
-			this._Label2.Text = "Label2";
+			this._Label2.Text = "ワクチンDM";
 			this._Label2.TabIndex = 0;
 			this._pnl_dm_vac.Controls.Add(this._Label2);
 			//
@@ -1153,7 +1153,7 @@ namespace EvviZo
 			this._btn_dm_vac_new.Location = new Point(126, 24);
 			this._btn_dm_vac_new.Size = new Size(110, 28);
 			this._btn_dm_vac_new.Name = "btn_dm_vac_new";
-			this._btn_dm_vac_new.Text = "dm_vac_new";
+			this._btn_dm_vac_new.Text = "新規検索";
 			this._btn_dm_vac_new.TabIndex = 1;
 			this._btn_dm_vac_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_vac.Controls.Add(this._btn_dm_vac_new);
@@ -1163,7 +1163,7 @@ namespace EvviZo
 			this._btn_dm_vac_searched.Location = new Point(244, 24);
 			this._btn_dm_vac_searched.Size = new Size(110, 28);
 			this._btn_dm_vac_searched.Name = "btn_dm_vac_searched";
-			this._btn_dm_vac_searched.Text = "dm_vac_searched";
+			this._btn_dm_vac_searched.Text = "前回検索結果";
 			this._btn_dm_vac_searched.TabIndex = 2;
 			this._btn_dm_vac_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_vac.Controls.Add(this._btn_dm_vac_searched);
@@ -1182,7 +1182,7 @@ namespace EvviZo
 			this._Label1.Location = new Point(8, 24);
 			this._Label1.Size = new Size(110, 20);
 			this._Label1.Name = "Label1";
-			this._Label1.Text = "Label1";
+			this._Label1.Text = "フィラリアDM";
 			this._Label1.TabIndex = 0;
 			this._pnl_dm_fila.Controls.Add(this._Label1);
 			//
@@ -1191,7 +1191,7 @@ namespace EvviZo
 			this._btn_dm_fila_new.Location = new Point(126, 24);
 			this._btn_dm_fila_new.Size = new Size(110, 28);
 			this._btn_dm_fila_new.Name = "btn_dm_fila_new";
-			this._btn_dm_fila_new.Text = "dm_fila_new";
+			this._btn_dm_fila_new.Text = "新規検索";
 			this._btn_dm_fila_new.TabIndex = 1;
 			this._btn_dm_fila_new.UseVisualStyleBackColor = true;
 			this._pnl_dm_fila.Controls.Add(this._btn_dm_fila_new);
@@ -1201,7 +1201,7 @@ namespace EvviZo
 			this._btn_dm_fila_searched.Location = new Point(244, 24);
 			this._btn_dm_fila_searched.Size = new Size(110, 28);
 			this._btn_dm_fila_searched.Name = "btn_dm_fila_searched";
-			this._btn_dm_fila_searched.Text = "dm_fila_searched";
+			this._btn_dm_fila_searched.Text = "前回検索結果";
 			this._btn_dm_fila_searched.TabIndex = 2;
 			this._btn_dm_fila_searched.UseVisualStyleBackColor = true;
 			this._pnl_dm_fila.Controls.Add(this._btn_dm_fila_searched);
@@ -1212,7 +1212,7 @@ namespace EvviZo
 			this._gbx_list_select.Size = new Size(480, 230);
 			this._gbx_list_select.AutoSize = false;
 			this._gbx_list_select.Name = "gbx_list_select";
-			this._gbx_list_select.Text = "list_select";
+			this._gbx_list_select.Text = "リスト";
 			this._gbx_list_select.TabIndex = 0;
 			this._C1DockingTabPage4.Controls.Add(this._gbx_list_select);
 			//
@@ -1222,7 +1222,7 @@ namespace EvviZo
 			this._gbx_dm_select.Size = new Size(480, 230);
 			this._gbx_dm_select.AutoSize = false;
 			this._gbx_dm_select.Name = "gbx_dm_select";
-			this._gbx_dm_select.Text = "dm_select";
+			this._gbx_dm_select.Text = "DM";
 			this._gbx_dm_select.TabIndex = 1;
 			this._C1DockingTabPage4.Controls.Add(this._gbx_dm_select);
 			//
@@ -1231,7 +1231,7 @@ namespace EvviZo
 			this._Label9.Location = new Point(8, 24);
 			this._Label9.Size = new Size(110, 20);
 			this._Label9.Name = "Label9";
-			this._Label9.Text = "Label9";
+			this._Label9.Text = "";
 			this._Label9.TabIndex = 0;
 			this._gbx_dm_select.Controls.Add(this._Label9);
 			//
@@ -1240,7 +1240,7 @@ namespace EvviZo
 			this._cbx_dm_dmchecked.Location = new Point(8, 24);
 			this._cbx_dm_dmchecked.Size = new Size(110, 22);
 			this._cbx_dm_dmchecked.Name = "cbx_dm_dmchecked";
-			this._cbx_dm_dmchecked.Text = "dm_dmchecked";
+			this._cbx_dm_dmchecked.Text = "DM送付";
 			this._cbx_dm_dmchecked.TabIndex = 0;
 			this._pnl_dm_dmchecked.Controls.Add(this._cbx_dm_dmchecked);
 			//
@@ -1249,7 +1249,7 @@ namespace EvviZo
 			this._cbx_dm_custtype.Location = new Point(8, 24);
 			this._cbx_dm_custtype.Size = new Size(110, 22);
 			this._cbx_dm_custtype.Name = "cbx_dm_custtype";
-			this._cbx_dm_custtype.Text = "dm_custtype";
+			this._cbx_dm_custtype.Text = "顧客区分";
 			this._cbx_dm_custtype.TabIndex = 0;
 			this._pnl_dm_custtype.Controls.Add(this._cbx_dm_custtype);
 			//
@@ -1258,7 +1258,7 @@ namespace EvviZo
 			this._cbx_dm_addr.Location = new Point(8, 24);
 			this._cbx_dm_addr.Size = new Size(110, 22);
 			this._cbx_dm_addr.Name = "cbx_dm_addr";
-			this._cbx_dm_addr.Text = "dm_addr";
+			this._cbx_dm_addr.Text = "住所";
 			this._cbx_dm_addr.TabIndex = 0;
 			this._pnl_dm_addr.Controls.Add(this._cbx_dm_addr);
 			//
@@ -1267,7 +1267,7 @@ namespace EvviZo
 			this._cbx_dm_lastvisit.Location = new Point(8, 24);
 			this._cbx_dm_lastvisit.Size = new Size(110, 22);
 			this._cbx_dm_lastvisit.Name = "cbx_dm_lastvisit";
-			this._cbx_dm_lastvisit.Text = "dm_lastvisit";
+			this._cbx_dm_lastvisit.Text = "最終来院日";
 			this._cbx_dm_lastvisit.TabIndex = 0;
 			this._pnl_dm_lastvisit.Controls.Add(this._cbx_dm_lastvisit);
 			//
@@ -1285,7 +1285,7 @@ namespace EvviZo
 			this._Label10.Location = new Point(126, 24);
 			this._Label10.Size = new Size(110, 20);
 			this._Label10.Name = "Label10";
-			this._Label10.Text = "Label10";
+			this._Label10.Text = "";
 			this._Label10.TabIndex = 1;
 			this._pnl_dm_addr.Controls.Add(this._Label10);
 			//
@@ -1311,7 +1311,7 @@ namespace EvviZo
 			this._btn_lastvisit_begindate.Location = new Point(126, 24);
 			this._btn_lastvisit_begindate.Size = new Size(110, 28);
 			this._btn_lastvisit_begindate.Name = "btn_lastvisit_begindate";
-			this._btn_lastvisit_begindate.Text = "lastvisit_begindate";
+			this._btn_lastvisit_begindate.Text = "カレンダー";
 			this._btn_lastvisit_begindate.TabIndex = 1;
 			this._btn_lastvisit_begindate.UseVisualStyleBackColor = true;
 			this._pnl_dm_lastvisit.Controls.Add(this._btn_lastvisit_begindate);
@@ -1329,7 +1329,7 @@ namespace EvviZo
 			this._Label14.Location = new Point(362, 24);
 			this._Label14.Size = new Size(110, 20);
 			this._Label14.Name = "Label14";
-			this._Label14.Text = "Label14";
+			this._Label14.Text = "～";
 			this._Label14.TabIndex = 3;
 			this._pnl_dm_lastvisit.Controls.Add(this._Label14);
 			//
@@ -1346,7 +1346,7 @@ namespace EvviZo
 			this._Label11.Location = new Point(126, 54);
 			this._Label11.Size = new Size(110, 20);
 			this._Label11.Name = "Label11";
-			this._Label11.Text = "Label11";
+			this._Label11.Text = "";
 			this._Label11.TabIndex = 5;
 			this._pnl_dm_lastvisit.Controls.Add(this._Label11);
 			//
@@ -1389,7 +1389,7 @@ namespace EvviZo
 			this._cbx_orderby_priority_postcode.Location = new Point(244, 24);
 			this._cbx_orderby_priority_postcode.Size = new Size(110, 22);
 			this._cbx_orderby_priority_postcode.Name = "cbx_orderby_priority_postcode";
-			this._cbx_orderby_priority_postcode.Text = "orderby_priority_postcode";
+			this._cbx_orderby_priority_postcode.Text = "郵便番号を優先";
 			this._cbx_orderby_priority_postcode.TabIndex = 2;
 			this._pnl_dm_dmchecked.Controls.Add(this._cbx_orderby_priority_postcode);
 			//
@@ -1398,7 +1398,7 @@ namespace EvviZo
 			this._rbtn_orderby_date.Location = new Point(362, 24);
 			this._rbtn_orderby_date.Size = new Size(110, 22);
 			this._rbtn_orderby_date.Name = "rbtn_orderby_date";
-			this._rbtn_orderby_date.Text = "orderby_date";
+			this._rbtn_orderby_date.Text = "日付順";
 			this._rbtn_orderby_date.TabIndex = 3;
 			this._pnl_dm_dmchecked.Controls.Add(this._rbtn_orderby_date);
 			//
@@ -1407,7 +1407,7 @@ namespace EvviZo
 			this._rbtn_dm_orderby_furigana.Location = new Point(8, 54);
 			this._rbtn_dm_orderby_furigana.Size = new Size(110, 22);
 			this._rbtn_dm_orderby_furigana.Name = "rbtn_dm_orderby_furigana";
-			this._rbtn_dm_orderby_furigana.Text = "dm_orderby_furigana";
+			this._rbtn_dm_orderby_furigana.Text = "フリガナ順";
 			this._rbtn_dm_orderby_furigana.TabIndex = 4;
 			this._pnl_dm_dmchecked.Controls.Add(this._rbtn_dm_orderby_furigana);
 			//
@@ -1416,7 +1416,7 @@ namespace EvviZo
 			this._rbtn_dm_orderby_karte_no.Location = new Point(126, 54);
 			this._rbtn_dm_orderby_karte_no.Size = new Size(110, 22);
 			this._rbtn_dm_orderby_karte_no.Name = "rbtn_dm_orderby_karte_no";
-			this._rbtn_dm_orderby_karte_no.Text = "dm_orderby_karte_no";
+			this._rbtn_dm_orderby_karte_no.Text = "カルテ番号順";
 			this._rbtn_dm_orderby_karte_no.TabIndex = 5;
 			this._pnl_dm_dmchecked.Controls.Add(this._rbtn_dm_orderby_karte_no);
 			//
@@ -1442,7 +1442,7 @@ namespace EvviZo
 			this._Label12.Location = new Point(8, 24);
 			this._Label12.Size = new Size(110, 20);
 			this._Label12.Name = "Label12";
-			this._Label12.Text = "Label12";
+			this._Label12.Text = "";
 			this._Label12.TabIndex = 0;
 			this._Panel2.Controls.Add(this._Label12);
 			//
@@ -1460,7 +1460,7 @@ namespace EvviZo
 			this._lbl_dm_searchcount.Location = new Point(8, 24);
 			this._lbl_dm_searchcount.Size = new Size(110, 20);
 			this._lbl_dm_searchcount.Name = "lbl_dm_searchcount";
-			this._lbl_dm_searchcount.Text = "dm_searchcount";
+			this._lbl_dm_searchcount.Text = "";
 			this._lbl_dm_searchcount.TabIndex = 0;
 			this._Panel9.Controls.Add(this._lbl_dm_searchcount);
 			//
@@ -1469,7 +1469,7 @@ namespace EvviZo
 			this._lbl_dm_title.Location = new Point(126, 24);
 			this._lbl_dm_title.Size = new Size(110, 20);
 			this._lbl_dm_title.Name = "lbl_dm_title";
-			this._lbl_dm_title.Text = "dm_title";
+			this._lbl_dm_title.Text = "";
 			this._lbl_dm_title.TabIndex = 1;
 			this._Panel9.Controls.Add(this._lbl_dm_title);
 			//
@@ -1493,35 +1493,35 @@ namespace EvviZo
 			// C1DockingTabPage5
 			//
 			this._C1DockingTabPage5.Name = "C1DockingTabPage5";
-			this._C1DockingTabPage5.Text = "C1DockingTabPage5";
+			this._C1DockingTabPage5.Text = "フィラリア";
 			this._C1DockingTabPage5.AutoScroll = true;
 			this._c1tab_dm_search_type.Controls.Add(this._C1DockingTabPage5);
 			//
 			// C1DockingTabPage6
 			//
 			this._C1DockingTabPage6.Name = "C1DockingTabPage6";
-			this._C1DockingTabPage6.Text = "C1DockingTabPage6";
+			this._C1DockingTabPage6.Text = "ワクチン";
 			this._C1DockingTabPage6.AutoScroll = true;
 			this._c1tab_dm_search_type.Controls.Add(this._C1DockingTabPage6);
 			//
 			// C1DockingTabPage7
 			//
 			this._C1DockingTabPage7.Name = "C1DockingTabPage7";
-			this._C1DockingTabPage7.Text = "C1DockingTabPage7";
+			this._C1DockingTabPage7.Text = "ノミ";
 			this._C1DockingTabPage7.AutoScroll = true;
 			this._c1tab_dm_search_type.Controls.Add(this._C1DockingTabPage7);
 			//
 			// C1DockingTabPage8
 			//
 			this._C1DockingTabPage8.Name = "C1DockingTabPage8";
-			this._C1DockingTabPage8.Text = "C1DockingTabPage8";
+			this._C1DockingTabPage8.Text = "狂犬病";
 			this._C1DockingTabPage8.AutoScroll = true;
 			this._c1tab_dm_search_type.Controls.Add(this._C1DockingTabPage8);
 			//
 			// C1DockingTabPage9
 			//
 			this._C1DockingTabPage9.Name = "C1DockingTabPage9";
-			this._C1DockingTabPage9.Text = "C1DockingTabPage9";
+			this._C1DockingTabPage9.Text = "狂犬病交付一覧";
 			this._C1DockingTabPage9.AutoScroll = true;
 			this._c1tab_dm_search_type.Controls.Add(this._C1DockingTabPage9);
 			//
@@ -1538,7 +1538,7 @@ namespace EvviZo
 			this._cbx_dm_petrange.Location = new Point(126, 24);
 			this._cbx_dm_petrange.Size = new Size(110, 22);
 			this._cbx_dm_petrange.Name = "cbx_dm_petrange";
-			this._cbx_dm_petrange.Text = "dm_petrange";
+			this._cbx_dm_petrange.Text = "対象動物";
 			this._cbx_dm_petrange.TabIndex = 1;
 			this._pnl_dm_petrange.Controls.Add(this._cbx_dm_petrange);
 			//
@@ -1547,7 +1547,7 @@ namespace EvviZo
 			this._Label13.Location = new Point(8, 24);
 			this._Label13.Size = new Size(110, 20);
 			this._Label13.Name = "Label13";
-			this._Label13.Text = "Label13";
+			this._Label13.Text = "～";
 			this._Label13.TabIndex = 0;
 			this._C1DockingTabPage9.Controls.Add(this._Label13);
 			//
@@ -1556,7 +1556,7 @@ namespace EvviZo
 			this._btn_dm_petrange_enddate.Location = new Point(244, 24);
 			this._btn_dm_petrange_enddate.Size = new Size(110, 28);
 			this._btn_dm_petrange_enddate.Name = "btn_dm_petrange_enddate";
-			this._btn_dm_petrange_enddate.Text = "dm_petrange_enddate";
+			this._btn_dm_petrange_enddate.Text = "カレンダー";
 			this._btn_dm_petrange_enddate.TabIndex = 2;
 			this._btn_dm_petrange_enddate.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_dm_petrange_enddate);
@@ -1566,7 +1566,7 @@ namespace EvviZo
 			this._btn_dm_petrange_begindate.Location = new Point(362, 24);
 			this._btn_dm_petrange_begindate.Size = new Size(110, 28);
 			this._btn_dm_petrange_begindate.Name = "btn_dm_petrange_begindate";
-			this._btn_dm_petrange_begindate.Text = "dm_petrange_begindate";
+			this._btn_dm_petrange_begindate.Text = "カレンダー";
 			this._btn_dm_petrange_begindate.TabIndex = 3;
 			this._btn_dm_petrange_begindate.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_dm_petrange_begindate);
@@ -1593,7 +1593,7 @@ namespace EvviZo
 			this._gbx_fila_searchrange.Size = new Size(480, 230);
 			this._gbx_fila_searchrange.AutoSize = false;
 			this._gbx_fila_searchrange.Name = "gbx_fila_searchrange";
-			this._gbx_fila_searchrange.Text = "fila_searchrange";
+			this._gbx_fila_searchrange.Text = "検索範囲";
 			this._gbx_fila_searchrange.TabIndex = 1;
 			this._C1DockingTabPage9.Controls.Add(this._gbx_fila_searchrange);
 			//
@@ -1603,7 +1603,7 @@ namespace EvviZo
 			this._gbx_fila_petkind.Size = new Size(480, 230);
 			this._gbx_fila_petkind.AutoSize = false;
 			this._gbx_fila_petkind.Name = "gbx_fila_petkind";
-			this._gbx_fila_petkind.Text = "fila_petkind";
+			this._gbx_fila_petkind.Text = "動物種";
 			this._gbx_fila_petkind.TabIndex = 2;
 			this._C1DockingTabPage9.Controls.Add(this._gbx_fila_petkind);
 			//
@@ -1612,7 +1612,7 @@ namespace EvviZo
 			this._cbx_fila_kind_other.Location = new Point(8, 24);
 			this._cbx_fila_kind_other.Size = new Size(110, 22);
 			this._cbx_fila_kind_other.Name = "cbx_fila_kind_other";
-			this._cbx_fila_kind_other.Text = "fila_kind_other";
+			this._cbx_fila_kind_other.Text = "その他";
 			this._cbx_fila_kind_other.TabIndex = 0;
 			this._gbx_fila_petkind.Controls.Add(this._cbx_fila_kind_other);
 			//
@@ -1621,7 +1621,7 @@ namespace EvviZo
 			this._cbx_fila_kind_cat.Location = new Point(126, 24);
 			this._cbx_fila_kind_cat.Size = new Size(110, 22);
 			this._cbx_fila_kind_cat.Name = "cbx_fila_kind_cat";
-			this._cbx_fila_kind_cat.Text = "fila_kind_cat";
+			this._cbx_fila_kind_cat.Text = "猫";
 			this._cbx_fila_kind_cat.TabIndex = 1;
 			this._gbx_fila_petkind.Controls.Add(this._cbx_fila_kind_cat);
 			//
@@ -1630,7 +1630,7 @@ namespace EvviZo
 			this._cbx_fila_kind_dog.Location = new Point(244, 24);
 			this._cbx_fila_kind_dog.Size = new Size(110, 22);
 			this._cbx_fila_kind_dog.Name = "cbx_fila_kind_dog";
-			this._cbx_fila_kind_dog.Text = "fila_kind_dog";
+			this._cbx_fila_kind_dog.Text = "犬";
 			this._cbx_fila_kind_dog.TabIndex = 2;
 			this._gbx_fila_petkind.Controls.Add(this._cbx_fila_kind_dog);
 			//
@@ -1639,7 +1639,7 @@ namespace EvviZo
 			this._lbl_fila_msg.Location = new Point(362, 24);
 			this._lbl_fila_msg.Size = new Size(110, 20);
 			this._lbl_fila_msg.Name = "lbl_fila_msg";
-			this._lbl_fila_msg.Text = "fila_msg";
+			this._lbl_fila_msg.Text = "";
 			this._lbl_fila_msg.TabIndex = 3;
 			this._gbx_fila_petkind.Controls.Add(this._lbl_fila_msg);
 			//
@@ -1657,7 +1657,7 @@ namespace EvviZo
 			this._Label16.Location = new Point(8, 24);
 			this._Label16.Size = new Size(110, 20);
 			this._Label16.Name = "Label16";
-			this._Label16.Text = "Label16";
+			this._Label16.Text = "～";
 			this._Label16.TabIndex = 0;
 			this._pnl_fila_daterange.Controls.Add(this._Label16);
 			//
@@ -1666,7 +1666,7 @@ namespace EvviZo
 			this._btn_fila_enddate.Location = new Point(126, 24);
 			this._btn_fila_enddate.Size = new Size(110, 28);
 			this._btn_fila_enddate.Name = "btn_fila_enddate";
-			this._btn_fila_enddate.Text = "fila_enddate";
+			this._btn_fila_enddate.Text = "カレンダー";
 			this._btn_fila_enddate.TabIndex = 1;
 			this._btn_fila_enddate.UseVisualStyleBackColor = true;
 			this._pnl_fila_daterange.Controls.Add(this._btn_fila_enddate);
@@ -1676,7 +1676,7 @@ namespace EvviZo
 			this._btn_fila_begindate.Location = new Point(244, 24);
 			this._btn_fila_begindate.Size = new Size(110, 28);
 			this._btn_fila_begindate.Name = "btn_fila_begindate";
-			this._btn_fila_begindate.Text = "fila_begindate";
+			this._btn_fila_begindate.Text = "カレンダー";
 			this._btn_fila_begindate.TabIndex = 2;
 			this._btn_fila_begindate.UseVisualStyleBackColor = true;
 			this._pnl_fila_daterange.Controls.Add(this._btn_fila_begindate);
@@ -1702,7 +1702,7 @@ namespace EvviZo
 			this._cbx_fila_contain_none_medic.Location = new Point(126, 54);
 			this._cbx_fila_contain_none_medic.Size = new Size(110, 22);
 			this._cbx_fila_contain_none_medic.Name = "cbx_fila_contain_none_medic";
-			this._cbx_fila_contain_none_medic.Text = "fila_contain_none_medic";
+			this._cbx_fila_contain_none_medic.Text = "未投薬を含む";
 			this._cbx_fila_contain_none_medic.TabIndex = 5;
 			this._pnl_fila_daterange.Controls.Add(this._cbx_fila_contain_none_medic);
 			//
@@ -1712,7 +1712,7 @@ namespace EvviZo
 			this._GroupBox6.Size = new Size(480, 230);
 			this._GroupBox6.AutoSize = false;
 			this._GroupBox6.Name = "GroupBox6";
-			this._GroupBox6.Text = "GroupBox6";
+			this._GroupBox6.Text = "";
 			this._GroupBox6.TabIndex = 4;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox6);
 			//
@@ -1722,7 +1722,7 @@ namespace EvviZo
 			this._GroupBox10.Size = new Size(480, 230);
 			this._GroupBox10.AutoSize = false;
 			this._GroupBox10.Name = "GroupBox10";
-			this._GroupBox10.Text = "GroupBox10";
+			this._GroupBox10.Text = "";
 			this._GroupBox10.TabIndex = 5;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox10);
 			//
@@ -1731,7 +1731,7 @@ namespace EvviZo
 			this._lbl_vac_msg.Location = new Point(8, 24);
 			this._lbl_vac_msg.Size = new Size(110, 20);
 			this._lbl_vac_msg.Name = "lbl_vac_msg";
-			this._lbl_vac_msg.Text = "vac_msg";
+			this._lbl_vac_msg.Text = "";
 			this._lbl_vac_msg.TabIndex = 0;
 			this._GroupBox10.Controls.Add(this._lbl_vac_msg);
 			//
@@ -1749,7 +1749,7 @@ namespace EvviZo
 			this._Label19.Location = new Point(8, 24);
 			this._Label19.Size = new Size(110, 20);
 			this._Label19.Name = "Label19";
-			this._Label19.Text = "Label19";
+			this._Label19.Text = "～";
 			this._Label19.TabIndex = 0;
 			this._pnl_vac_daterange.Controls.Add(this._Label19);
 			//
@@ -1758,7 +1758,7 @@ namespace EvviZo
 			this._btn_vac_enddate.Location = new Point(126, 24);
 			this._btn_vac_enddate.Size = new Size(110, 28);
 			this._btn_vac_enddate.Name = "btn_vac_enddate";
-			this._btn_vac_enddate.Text = "vac_enddate";
+			this._btn_vac_enddate.Text = "カレンダー";
 			this._btn_vac_enddate.TabIndex = 1;
 			this._btn_vac_enddate.UseVisualStyleBackColor = true;
 			this._pnl_vac_daterange.Controls.Add(this._btn_vac_enddate);
@@ -1768,7 +1768,7 @@ namespace EvviZo
 			this._btn_vac_begindate.Location = new Point(244, 24);
 			this._btn_vac_begindate.Size = new Size(110, 28);
 			this._btn_vac_begindate.Name = "btn_vac_begindate";
-			this._btn_vac_begindate.Text = "vac_begindate";
+			this._btn_vac_begindate.Text = "カレンダー";
 			this._btn_vac_begindate.TabIndex = 2;
 			this._btn_vac_begindate.UseVisualStyleBackColor = true;
 			this._pnl_vac_daterange.Controls.Add(this._btn_vac_begindate);
@@ -1795,7 +1795,7 @@ namespace EvviZo
 			this._GroupBox11.Size = new Size(480, 230);
 			this._GroupBox11.AutoSize = false;
 			this._GroupBox11.Name = "GroupBox11";
-			this._GroupBox11.Text = "GroupBox11";
+			this._GroupBox11.Text = "動物種";
 			this._GroupBox11.TabIndex = 7;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox11);
 			//
@@ -1804,7 +1804,7 @@ namespace EvviZo
 			this._cbx_vac_kind_other.Location = new Point(8, 24);
 			this._cbx_vac_kind_other.Size = new Size(110, 22);
 			this._cbx_vac_kind_other.Name = "cbx_vac_kind_other";
-			this._cbx_vac_kind_other.Text = "vac_kind_other";
+			this._cbx_vac_kind_other.Text = "その他";
 			this._cbx_vac_kind_other.TabIndex = 0;
 			this._GroupBox11.Controls.Add(this._cbx_vac_kind_other);
 			//
@@ -1813,7 +1813,7 @@ namespace EvviZo
 			this._cbx_vac_kind_cat.Location = new Point(126, 24);
 			this._cbx_vac_kind_cat.Size = new Size(110, 22);
 			this._cbx_vac_kind_cat.Name = "cbx_vac_kind_cat";
-			this._cbx_vac_kind_cat.Text = "vac_kind_cat";
+			this._cbx_vac_kind_cat.Text = "猫";
 			this._cbx_vac_kind_cat.TabIndex = 1;
 			this._GroupBox11.Controls.Add(this._cbx_vac_kind_cat);
 			//
@@ -1822,7 +1822,7 @@ namespace EvviZo
 			this._cbx_vac_kind_dog.Location = new Point(244, 24);
 			this._cbx_vac_kind_dog.Size = new Size(110, 22);
 			this._cbx_vac_kind_dog.Name = "cbx_vac_kind_dog";
-			this._cbx_vac_kind_dog.Text = "vac_kind_dog";
+			this._cbx_vac_kind_dog.Text = "犬";
 			this._cbx_vac_kind_dog.TabIndex = 2;
 			this._GroupBox11.Controls.Add(this._cbx_vac_kind_dog);
 			//
@@ -1832,7 +1832,7 @@ namespace EvviZo
 			this._gbx_nomi_type.Size = new Size(480, 230);
 			this._gbx_nomi_type.AutoSize = false;
 			this._gbx_nomi_type.Name = "gbx_nomi_type";
-			this._gbx_nomi_type.Text = "nomi_type";
+			this._gbx_nomi_type.Text = "種類";
 			this._gbx_nomi_type.TabIndex = 8;
 			this._C1DockingTabPage9.Controls.Add(this._gbx_nomi_type);
 			//
@@ -1842,7 +1842,7 @@ namespace EvviZo
 			this._GroupBox13.Size = new Size(480, 230);
 			this._GroupBox13.AutoSize = false;
 			this._GroupBox13.Name = "GroupBox13";
-			this._GroupBox13.Text = "GroupBox13";
+			this._GroupBox13.Text = "";
 			this._GroupBox13.TabIndex = 9;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox13);
 			//
@@ -1851,7 +1851,7 @@ namespace EvviZo
 			this._cbx_nomi_contain_none_medic.Location = new Point(8, 24);
 			this._cbx_nomi_contain_none_medic.Size = new Size(110, 22);
 			this._cbx_nomi_contain_none_medic.Name = "cbx_nomi_contain_none_medic";
-			this._cbx_nomi_contain_none_medic.Text = "nomi_contain_none_medic";
+			this._cbx_nomi_contain_none_medic.Text = "未投薬を含む";
 			this._cbx_nomi_contain_none_medic.TabIndex = 0;
 			this._GroupBox13.Controls.Add(this._cbx_nomi_contain_none_medic);
 			//
@@ -1860,7 +1860,7 @@ namespace EvviZo
 			this._lbl_nomi_msg.Location = new Point(126, 24);
 			this._lbl_nomi_msg.Size = new Size(110, 20);
 			this._lbl_nomi_msg.Name = "lbl_nomi_msg";
-			this._lbl_nomi_msg.Text = "nomi_msg";
+			this._lbl_nomi_msg.Text = "";
 			this._lbl_nomi_msg.TabIndex = 1;
 			this._GroupBox13.Controls.Add(this._lbl_nomi_msg);
 			//
@@ -1878,7 +1878,7 @@ namespace EvviZo
 			this._Label23.Location = new Point(8, 24);
 			this._Label23.Size = new Size(110, 20);
 			this._Label23.Name = "Label23";
-			this._Label23.Text = "Label23";
+			this._Label23.Text = "～";
 			this._Label23.TabIndex = 0;
 			this._pnl_nomi_daterange.Controls.Add(this._Label23);
 			//
@@ -1887,7 +1887,7 @@ namespace EvviZo
 			this._btn_nomi_enddate.Location = new Point(126, 24);
 			this._btn_nomi_enddate.Size = new Size(110, 28);
 			this._btn_nomi_enddate.Name = "btn_nomi_enddate";
-			this._btn_nomi_enddate.Text = "nomi_enddate";
+			this._btn_nomi_enddate.Text = "カレンダー";
 			this._btn_nomi_enddate.TabIndex = 1;
 			this._btn_nomi_enddate.UseVisualStyleBackColor = true;
 			this._pnl_nomi_daterange.Controls.Add(this._btn_nomi_enddate);
@@ -1897,7 +1897,7 @@ namespace EvviZo
 			this._btn_nomi_begindate.Location = new Point(244, 24);
 			this._btn_nomi_begindate.Size = new Size(110, 28);
 			this._btn_nomi_begindate.Name = "btn_nomi_begindate";
-			this._btn_nomi_begindate.Text = "nomi_begindate";
+			this._btn_nomi_begindate.Text = "カレンダー";
 			this._btn_nomi_begindate.TabIndex = 2;
 			this._btn_nomi_begindate.UseVisualStyleBackColor = true;
 			this._pnl_nomi_daterange.Controls.Add(this._btn_nomi_begindate);
@@ -1924,7 +1924,7 @@ namespace EvviZo
 			this._GroupBox14.Size = new Size(480, 230);
 			this._GroupBox14.AutoSize = false;
 			this._GroupBox14.Name = "GroupBox14";
-			this._GroupBox14.Text = "GroupBox14";
+			this._GroupBox14.Text = "動物種";
 			this._GroupBox14.TabIndex = 11;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox14);
 			//
@@ -1933,7 +1933,7 @@ namespace EvviZo
 			this._cbx_nomi_kind_other.Location = new Point(8, 24);
 			this._cbx_nomi_kind_other.Size = new Size(110, 22);
 			this._cbx_nomi_kind_other.Name = "cbx_nomi_kind_other";
-			this._cbx_nomi_kind_other.Text = "nomi_kind_other";
+			this._cbx_nomi_kind_other.Text = "その他";
 			this._cbx_nomi_kind_other.TabIndex = 0;
 			this._GroupBox14.Controls.Add(this._cbx_nomi_kind_other);
 			//
@@ -1942,7 +1942,7 @@ namespace EvviZo
 			this._cbx_nomi_kind_cat.Location = new Point(126, 24);
 			this._cbx_nomi_kind_cat.Size = new Size(110, 22);
 			this._cbx_nomi_kind_cat.Name = "cbx_nomi_kind_cat";
-			this._cbx_nomi_kind_cat.Text = "nomi_kind_cat";
+			this._cbx_nomi_kind_cat.Text = "猫";
 			this._cbx_nomi_kind_cat.TabIndex = 1;
 			this._GroupBox14.Controls.Add(this._cbx_nomi_kind_cat);
 			//
@@ -1951,7 +1951,7 @@ namespace EvviZo
 			this._cbx_nomi_kind_dog.Location = new Point(244, 24);
 			this._cbx_nomi_kind_dog.Size = new Size(110, 22);
 			this._cbx_nomi_kind_dog.Name = "cbx_nomi_kind_dog";
-			this._cbx_nomi_kind_dog.Text = "nomi_kind_dog";
+			this._cbx_nomi_kind_dog.Text = "犬";
 			this._cbx_nomi_kind_dog.TabIndex = 2;
 			this._GroupBox14.Controls.Add(this._cbx_nomi_kind_dog);
 			//
@@ -1961,7 +1961,7 @@ namespace EvviZo
 			this._GroupBox15.Size = new Size(480, 230);
 			this._GroupBox15.AutoSize = false;
 			this._GroupBox15.Name = "GroupBox15";
-			this._GroupBox15.Text = "GroupBox15";
+			this._GroupBox15.Text = "";
 			this._GroupBox15.TabIndex = 12;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox15);
 			//
@@ -1971,7 +1971,7 @@ namespace EvviZo
 			this._GroupBox16.Size = new Size(480, 230);
 			this._GroupBox16.AutoSize = false;
 			this._GroupBox16.Name = "GroupBox16";
-			this._GroupBox16.Text = "GroupBox16";
+			this._GroupBox16.Text = "";
 			this._GroupBox16.TabIndex = 13;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox16);
 			//
@@ -1980,7 +1980,7 @@ namespace EvviZo
 			this._lbl_kyoken_msg.Location = new Point(8, 24);
 			this._lbl_kyoken_msg.Size = new Size(110, 20);
 			this._lbl_kyoken_msg.Name = "lbl_kyoken_msg";
-			this._lbl_kyoken_msg.Text = "kyoken_msg";
+			this._lbl_kyoken_msg.Text = "";
 			this._lbl_kyoken_msg.TabIndex = 0;
 			this._GroupBox16.Controls.Add(this._lbl_kyoken_msg);
 			//
@@ -1989,7 +1989,7 @@ namespace EvviZo
 			this._rbtn_kyoken_deputy.Location = new Point(8, 24);
 			this._rbtn_kyoken_deputy.Size = new Size(110, 22);
 			this._rbtn_kyoken_deputy.Name = "rbtn_kyoken_deputy";
-			this._rbtn_kyoken_deputy.Text = "kyoken_deputy";
+			this._rbtn_kyoken_deputy.Text = "代行あり";
 			this._rbtn_kyoken_deputy.TabIndex = 0;
 			this._gbx_kyoken_deputy.Controls.Add(this._rbtn_kyoken_deputy);
 			//
@@ -1998,7 +1998,7 @@ namespace EvviZo
 			this._rbtn_kyoken_both.Location = new Point(126, 24);
 			this._rbtn_kyoken_both.Size = new Size(110, 22);
 			this._rbtn_kyoken_both.Name = "rbtn_kyoken_both";
-			this._rbtn_kyoken_both.Text = "kyoken_both";
+			this._rbtn_kyoken_both.Text = "両方";
 			this._rbtn_kyoken_both.TabIndex = 1;
 			this._GroupBox16.Controls.Add(this._rbtn_kyoken_both);
 			//
@@ -2016,7 +2016,7 @@ namespace EvviZo
 			this._Label27.Location = new Point(8, 24);
 			this._Label27.Size = new Size(110, 20);
 			this._Label27.Name = "Label27";
-			this._Label27.Text = "Label27";
+			this._Label27.Text = "～";
 			this._Label27.TabIndex = 0;
 			this._pnl_kyoken_daterange.Controls.Add(this._Label27);
 			//
@@ -2025,7 +2025,7 @@ namespace EvviZo
 			this._btn_kyoken_enddate.Location = new Point(126, 24);
 			this._btn_kyoken_enddate.Size = new Size(110, 28);
 			this._btn_kyoken_enddate.Name = "btn_kyoken_enddate";
-			this._btn_kyoken_enddate.Text = "kyoken_enddate";
+			this._btn_kyoken_enddate.Text = "カレンダー";
 			this._btn_kyoken_enddate.TabIndex = 1;
 			this._btn_kyoken_enddate.UseVisualStyleBackColor = true;
 			this._pnl_kyoken_daterange.Controls.Add(this._btn_kyoken_enddate);
@@ -2035,7 +2035,7 @@ namespace EvviZo
 			this._btn_kyoken_begindate.Location = new Point(244, 24);
 			this._btn_kyoken_begindate.Size = new Size(110, 28);
 			this._btn_kyoken_begindate.Name = "btn_kyoken_begindate";
-			this._btn_kyoken_begindate.Text = "kyoken_begindate";
+			this._btn_kyoken_begindate.Text = "カレンダー";
 			this._btn_kyoken_begindate.TabIndex = 2;
 			this._btn_kyoken_begindate.UseVisualStyleBackColor = true;
 			this._pnl_kyoken_daterange.Controls.Add(this._btn_kyoken_begindate);
@@ -2062,7 +2062,7 @@ namespace EvviZo
 			this._GroupBox17.Size = new Size(480, 230);
 			this._GroupBox17.AutoSize = false;
 			this._GroupBox17.Name = "GroupBox17";
-			this._GroupBox17.Text = "GroupBox17";
+			this._GroupBox17.Text = "動物種";
 			this._GroupBox17.TabIndex = 15;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox17);
 			//
@@ -2071,7 +2071,7 @@ namespace EvviZo
 			this._cbx_kyoken_kind_other.Location = new Point(8, 24);
 			this._cbx_kyoken_kind_other.Size = new Size(110, 22);
 			this._cbx_kyoken_kind_other.Name = "cbx_kyoken_kind_other";
-			this._cbx_kyoken_kind_other.Text = "kyoken_kind_other";
+			this._cbx_kyoken_kind_other.Text = "その他";
 			this._cbx_kyoken_kind_other.TabIndex = 0;
 			this._GroupBox17.Controls.Add(this._cbx_kyoken_kind_other);
 			//
@@ -2080,7 +2080,7 @@ namespace EvviZo
 			this._cbx_kyoken_kind_dog.Location = new Point(126, 24);
 			this._cbx_kyoken_kind_dog.Size = new Size(110, 22);
 			this._cbx_kyoken_kind_dog.Name = "cbx_kyoken_kind_dog";
-			this._cbx_kyoken_kind_dog.Text = "kyoken_kind_dog";
+			this._cbx_kyoken_kind_dog.Text = "犬";
 			this._cbx_kyoken_kind_dog.TabIndex = 1;
 			this._GroupBox17.Controls.Add(this._cbx_kyoken_kind_dog);
 			//
@@ -2090,7 +2090,7 @@ namespace EvviZo
 			this._GroupBox18.Size = new Size(480, 230);
 			this._GroupBox18.AutoSize = false;
 			this._GroupBox18.Name = "GroupBox18";
-			this._GroupBox18.Text = "GroupBox18";
+			this._GroupBox18.Text = "";
 			this._GroupBox18.TabIndex = 16;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox18);
 			//
@@ -2100,7 +2100,7 @@ namespace EvviZo
 			this._GroupBox19.Size = new Size(480, 230);
 			this._GroupBox19.AutoSize = false;
 			this._GroupBox19.Name = "GroupBox19";
-			this._GroupBox19.Text = "GroupBox19";
+			this._GroupBox19.Text = "";
 			this._GroupBox19.TabIndex = 17;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox19);
 			//
@@ -2110,7 +2110,7 @@ namespace EvviZo
 			this._GroupBox20.Size = new Size(480, 230);
 			this._GroupBox20.AutoSize = false;
 			this._GroupBox20.Name = "GroupBox20";
-			this._GroupBox20.Text = "GroupBox20";
+			this._GroupBox20.Text = "動物種";
 			this._GroupBox20.TabIndex = 18;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox20);
 			//
@@ -2119,7 +2119,7 @@ namespace EvviZo
 			this._cbx_petkind_breed.Location = new Point(8, 24);
 			this._cbx_petkind_breed.Size = new Size(110, 22);
 			this._cbx_petkind_breed.Name = "cbx_petkind_breed";
-			this._cbx_petkind_breed.Text = "petkind_breed";
+			this._cbx_petkind_breed.Text = "品種";
 			this._cbx_petkind_breed.TabIndex = 0;
 			this._gbx_petkind_breed.Controls.Add(this._cbx_petkind_breed);
 			//
@@ -2128,7 +2128,7 @@ namespace EvviZo
 			this._cbx_petkind_kind_other.Location = new Point(8, 24);
 			this._cbx_petkind_kind_other.Size = new Size(110, 22);
 			this._cbx_petkind_kind_other.Name = "cbx_petkind_kind_other";
-			this._cbx_petkind_kind_other.Text = "petkind_kind_other";
+			this._cbx_petkind_kind_other.Text = "その他";
 			this._cbx_petkind_kind_other.TabIndex = 0;
 			this._GroupBox20.Controls.Add(this._cbx_petkind_kind_other);
 			//
@@ -2137,7 +2137,7 @@ namespace EvviZo
 			this._cbx_petkind_kind_cat.Location = new Point(126, 24);
 			this._cbx_petkind_kind_cat.Size = new Size(110, 22);
 			this._cbx_petkind_kind_cat.Name = "cbx_petkind_kind_cat";
-			this._cbx_petkind_kind_cat.Text = "petkind_kind_cat";
+			this._cbx_petkind_kind_cat.Text = "猫";
 			this._cbx_petkind_kind_cat.TabIndex = 1;
 			this._GroupBox20.Controls.Add(this._cbx_petkind_kind_cat);
 			//
@@ -2146,7 +2146,7 @@ namespace EvviZo
 			this._cbx_petkind_kind_dog.Location = new Point(244, 24);
 			this._cbx_petkind_kind_dog.Size = new Size(110, 22);
 			this._cbx_petkind_kind_dog.Name = "cbx_petkind_kind_dog";
-			this._cbx_petkind_kind_dog.Text = "petkind_kind_dog";
+			this._cbx_petkind_kind_dog.Text = "犬";
 			this._cbx_petkind_kind_dog.TabIndex = 2;
 			this._GroupBox20.Controls.Add(this._cbx_petkind_kind_dog);
 			//
@@ -2163,7 +2163,7 @@ namespace EvviZo
 			this._Label34.Location = new Point(362, 24);
 			this._Label34.Size = new Size(110, 20);
 			this._Label34.Name = "Label34";
-			this._Label34.Text = "Label34";
+			this._Label34.Text = "";
 			this._Label34.TabIndex = 3;
 			this._GroupBox20.Controls.Add(this._Label34);
 			//
@@ -2172,7 +2172,7 @@ namespace EvviZo
 			this._Label32.Location = new Point(8, 54);
 			this._Label32.Size = new Size(110, 20);
 			this._Label32.Name = "Label32";
-			this._Label32.Text = "Label32";
+			this._Label32.Text = "";
 			this._Label32.TabIndex = 4;
 			this._GroupBox20.Controls.Add(this._Label32);
 			//
@@ -2182,7 +2182,7 @@ namespace EvviZo
 			this._GroupBox21.Size = new Size(480, 230);
 			this._GroupBox21.AutoSize = false;
 			this._GroupBox21.Name = "GroupBox21";
-			this._GroupBox21.Text = "GroupBox21";
+			this._GroupBox21.Text = "";
 			this._GroupBox21.TabIndex = 19;
 			this._C1DockingTabPage9.Controls.Add(this._GroupBox21);
 			//
@@ -2191,14 +2191,14 @@ namespace EvviZo
 			this._rbtn_kyoken_none_deputy.Location = new Point(8, 24);
 			this._rbtn_kyoken_none_deputy.Size = new Size(110, 22);
 			this._rbtn_kyoken_none_deputy.Name = "rbtn_kyoken_none_deputy";
-			this._rbtn_kyoken_none_deputy.Text = "kyoken_none_deputy";
+			this._rbtn_kyoken_none_deputy.Text = "代行なし";
 			this._rbtn_kyoken_none_deputy.TabIndex = 0;
 			this._GroupBox21.Controls.Add(this._rbtn_kyoken_none_deputy);
 			//
 			// C1DockingTabPage10
 			//
 			this._C1DockingTabPage10.Name = "C1DockingTabPage10";
-			this._C1DockingTabPage10.Text = "C1DockingTabPage10";
+			this._C1DockingTabPage10.Text = "動物種別";
 			this._C1DockingTabPage10.AutoScroll = true;
 			this._c1tab_dm_search_type.Controls.Add(this._C1DockingTabPage10);
 			//
@@ -2208,7 +2208,7 @@ namespace EvviZo
 			this._GroupBox22.Size = new Size(480, 230);
 			this._GroupBox22.AutoSize = false;
 			this._GroupBox22.Name = "GroupBox22";
-			this._GroupBox22.Text = "GroupBox22";
+			this._GroupBox22.Text = "";
 			this._GroupBox22.TabIndex = 0;
 			this._C1DockingTabPage10.Controls.Add(this._GroupBox22);
 			//
@@ -2218,7 +2218,7 @@ namespace EvviZo
 			this._GroupBox23.Size = new Size(480, 230);
 			this._GroupBox23.AutoSize = false;
 			this._GroupBox23.Name = "GroupBox23";
-			this._GroupBox23.Text = "GroupBox23";
+			this._GroupBox23.Text = "";
 			this._GroupBox23.TabIndex = 1;
 			this._C1DockingTabPage10.Controls.Add(this._GroupBox23);
 			//
@@ -2235,7 +2235,7 @@ namespace EvviZo
 			this._Label30.Location = new Point(8, 24);
 			this._Label30.Size = new Size(110, 20);
 			this._Label30.Name = "Label30";
-			this._Label30.Text = "Label30";
+			this._Label30.Text = "";
 			this._Label30.TabIndex = 0;
 			this._GroupBox23.Controls.Add(this._Label30);
 			//
@@ -2253,7 +2253,7 @@ namespace EvviZo
 			this._Label29.Location = new Point(8, 24);
 			this._Label29.Size = new Size(110, 20);
 			this._Label29.Name = "Label29";
-			this._Label29.Text = "Label29";
+			this._Label29.Text = "～";
 			this._Label29.TabIndex = 0;
 			this._pnl_kyokenissue_daterange.Controls.Add(this._Label29);
 			//
@@ -2262,7 +2262,7 @@ namespace EvviZo
 			this._btn_kyokenissue_enddate.Location = new Point(126, 24);
 			this._btn_kyokenissue_enddate.Size = new Size(110, 28);
 			this._btn_kyokenissue_enddate.Name = "btn_kyokenissue_enddate";
-			this._btn_kyokenissue_enddate.Text = "kyokenissue_enddate";
+			this._btn_kyokenissue_enddate.Text = "カレンダー";
 			this._btn_kyokenissue_enddate.TabIndex = 1;
 			this._btn_kyokenissue_enddate.UseVisualStyleBackColor = true;
 			this._pnl_kyokenissue_daterange.Controls.Add(this._btn_kyokenissue_enddate);
@@ -2272,7 +2272,7 @@ namespace EvviZo
 			this._btn_kyokenissue_begindate.Location = new Point(244, 24);
 			this._btn_kyokenissue_begindate.Size = new Size(110, 28);
 			this._btn_kyokenissue_begindate.Name = "btn_kyokenissue_begindate";
-			this._btn_kyokenissue_begindate.Text = "kyokenissue_begindate";
+			this._btn_kyokenissue_begindate.Text = "カレンダー";
 			this._btn_kyokenissue_begindate.TabIndex = 2;
 			this._btn_kyokenissue_begindate.UseVisualStyleBackColor = true;
 			this._pnl_kyokenissue_daterange.Controls.Add(this._btn_kyokenissue_begindate);
@@ -2299,7 +2299,7 @@ namespace EvviZo
 			this._GroupBox24.Size = new Size(480, 230);
 			this._GroupBox24.AutoSize = false;
 			this._GroupBox24.Name = "GroupBox24";
-			this._GroupBox24.Text = "GroupBox24";
+			this._GroupBox24.Text = "動物種";
 			this._GroupBox24.TabIndex = 3;
 			this._C1DockingTabPage10.Controls.Add(this._GroupBox24);
 			//
@@ -2308,7 +2308,7 @@ namespace EvviZo
 			this._cbx_kyokenissue_kind_other.Location = new Point(8, 24);
 			this._cbx_kyokenissue_kind_other.Size = new Size(110, 22);
 			this._cbx_kyokenissue_kind_other.Name = "cbx_kyokenissue_kind_other";
-			this._cbx_kyokenissue_kind_other.Text = "kyokenissue_kind_other";
+			this._cbx_kyokenissue_kind_other.Text = "その他";
 			this._cbx_kyokenissue_kind_other.TabIndex = 0;
 			this._GroupBox24.Controls.Add(this._cbx_kyokenissue_kind_other);
 			//
@@ -2317,7 +2317,7 @@ namespace EvviZo
 			this._cbx_kyokenissue_kind_dog.Location = new Point(126, 24);
 			this._cbx_kyokenissue_kind_dog.Size = new Size(110, 22);
 			this._cbx_kyokenissue_kind_dog.Name = "cbx_kyokenissue_kind_dog";
-			this._cbx_kyokenissue_kind_dog.Text = "kyokenissue_kind_dog";
+			this._cbx_kyokenissue_kind_dog.Text = "犬";
 			this._cbx_kyokenissue_kind_dog.TabIndex = 1;
 			this._GroupBox24.Controls.Add(this._cbx_kyokenissue_kind_dog);
 			//
@@ -2326,7 +2326,7 @@ namespace EvviZo
 			this._rbtn_dm_bypet.Location = new Point(244, 24);
 			this._rbtn_dm_bypet.Size = new Size(110, 22);
 			this._rbtn_dm_bypet.Name = "rbtn_dm_bypet";
-			this._rbtn_dm_bypet.Text = "dm_bypet";
+			this._rbtn_dm_bypet.Text = "動物ごと";
 			this._rbtn_dm_bypet.TabIndex = 2;
 			this._GroupBox24.Controls.Add(this._rbtn_dm_bypet);
 			//
@@ -2335,7 +2335,7 @@ namespace EvviZo
 			this._rbtn_dm_bycust.Location = new Point(362, 24);
 			this._rbtn_dm_bycust.Size = new Size(110, 22);
 			this._rbtn_dm_bycust.Name = "rbtn_dm_bycust";
-			this._rbtn_dm_bycust.Text = "dm_bycust";
+			this._rbtn_dm_bycust.Text = "飼主ごと";
 			this._rbtn_dm_bycust.TabIndex = 3;
 			this._GroupBox24.Controls.Add(this._rbtn_dm_bycust);
 			//
@@ -2353,7 +2353,7 @@ namespace EvviZo
 			this._rbtn_fila_none_medic.Location = new Point(8, 24);
 			this._rbtn_fila_none_medic.Size = new Size(110, 22);
 			this._rbtn_fila_none_medic.Name = "rbtn_fila_none_medic";
-			this._rbtn_fila_none_medic.Text = "fila_none_medic";
+			this._rbtn_fila_none_medic.Text = "未投薬";
 			this._rbtn_fila_none_medic.TabIndex = 0;
 			this._pnl_conbine_bycust.Controls.Add(this._rbtn_fila_none_medic);
 			//
@@ -2362,7 +2362,7 @@ namespace EvviZo
 			this._rbtn_fila_outorderdate.Location = new Point(126, 24);
 			this._rbtn_fila_outorderdate.Size = new Size(110, 22);
 			this._rbtn_fila_outorderdate.Name = "rbtn_fila_outorderdate";
-			this._rbtn_fila_outorderdate.Text = "fila_outorderdate";
+			this._rbtn_fila_outorderdate.Text = "予定日超過";
 			this._rbtn_fila_outorderdate.TabIndex = 1;
 			this._pnl_conbine_bycust.Controls.Add(this._rbtn_fila_outorderdate);
 			//
@@ -2371,7 +2371,7 @@ namespace EvviZo
 			this._rbtn_fila_nextdate.Location = new Point(244, 24);
 			this._rbtn_fila_nextdate.Size = new Size(110, 22);
 			this._rbtn_fila_nextdate.Name = "rbtn_fila_nextdate";
-			this._rbtn_fila_nextdate.Text = "fila_nextdate";
+			this._rbtn_fila_nextdate.Text = "次回予定日";
 			this._rbtn_fila_nextdate.TabIndex = 2;
 			this._pnl_conbine_bycust.Controls.Add(this._rbtn_fila_nextdate);
 			//
@@ -2380,7 +2380,7 @@ namespace EvviZo
 			this._rbtn_fila_lastdate.Location = new Point(362, 24);
 			this._rbtn_fila_lastdate.Size = new Size(110, 22);
 			this._rbtn_fila_lastdate.Name = "rbtn_fila_lastdate";
-			this._rbtn_fila_lastdate.Text = "fila_lastdate";
+			this._rbtn_fila_lastdate.Text = "最終投薬日";
 			this._rbtn_fila_lastdate.TabIndex = 3;
 			this._pnl_conbine_bycust.Controls.Add(this._rbtn_fila_lastdate);
 			//
@@ -2398,7 +2398,7 @@ namespace EvviZo
 			this._btn_dm_notsend_all.Location = new Point(244, 54);
 			this._btn_dm_notsend_all.Size = new Size(110, 28);
 			this._btn_dm_notsend_all.Name = "btn_dm_notsend_all";
-			this._btn_dm_notsend_all.Text = "dm_notsend_all";
+			this._btn_dm_notsend_all.Text = "全不送付";
 			this._btn_dm_notsend_all.TabIndex = 6;
 			this._btn_dm_notsend_all.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_dm_notsend_all);
@@ -2408,7 +2408,7 @@ namespace EvviZo
 			this._btn_dm_send_all.Location = new Point(362, 54);
 			this._btn_dm_send_all.Size = new Size(110, 28);
 			this._btn_dm_send_all.Name = "btn_dm_send_all";
-			this._btn_dm_send_all.Text = "dm_send_all";
+			this._btn_dm_send_all.Text = "全送付";
 			this._btn_dm_send_all.TabIndex = 7;
 			this._btn_dm_send_all.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_dm_send_all);
@@ -2418,7 +2418,7 @@ namespace EvviZo
 			this._rbtn_vac_none_medic.Location = new Point(8, 84);
 			this._rbtn_vac_none_medic.Size = new Size(110, 22);
 			this._rbtn_vac_none_medic.Name = "rbtn_vac_none_medic";
-			this._rbtn_vac_none_medic.Text = "vac_none_medic";
+			this._rbtn_vac_none_medic.Text = "未接種";
 			this._rbtn_vac_none_medic.TabIndex = 8;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_vac_none_medic);
 			//
@@ -2427,7 +2427,7 @@ namespace EvviZo
 			this._rbtn_vac_nextdate.Location = new Point(126, 84);
 			this._rbtn_vac_nextdate.Size = new Size(110, 22);
 			this._rbtn_vac_nextdate.Name = "rbtn_vac_nextdate";
-			this._rbtn_vac_nextdate.Text = "vac_nextdate";
+			this._rbtn_vac_nextdate.Text = "次回予定日";
 			this._rbtn_vac_nextdate.TabIndex = 9;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_vac_nextdate);
 			//
@@ -2436,7 +2436,7 @@ namespace EvviZo
 			this._rbtn_vac_lastdate.Location = new Point(244, 84);
 			this._rbtn_vac_lastdate.Size = new Size(110, 22);
 			this._rbtn_vac_lastdate.Name = "rbtn_vac_lastdate";
-			this._rbtn_vac_lastdate.Text = "vac_lastdate";
+			this._rbtn_vac_lastdate.Text = "最終接種日";
 			this._rbtn_vac_lastdate.TabIndex = 10;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_vac_lastdate);
 			//
@@ -2445,7 +2445,7 @@ namespace EvviZo
 			this._cbx_vac_contain_none_medic.Location = new Point(362, 84);
 			this._cbx_vac_contain_none_medic.Size = new Size(110, 22);
 			this._cbx_vac_contain_none_medic.Name = "cbx_vac_contain_none_medic";
-			this._cbx_vac_contain_none_medic.Text = "vac_contain_none_medic";
+			this._cbx_vac_contain_none_medic.Text = "未接種を含む";
 			this._cbx_vac_contain_none_medic.TabIndex = 11;
 			this._pnl_dm_petrange.Controls.Add(this._cbx_vac_contain_none_medic);
 			//
@@ -2454,7 +2454,7 @@ namespace EvviZo
 			this._rbtn_vac_both.Location = new Point(8, 114);
 			this._rbtn_vac_both.Size = new Size(110, 22);
 			this._rbtn_vac_both.Name = "rbtn_vac_both";
-			this._rbtn_vac_both.Text = "vac_both";
+			this._rbtn_vac_both.Text = "両方";
 			this._rbtn_vac_both.TabIndex = 12;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_vac_both);
 			//
@@ -2463,7 +2463,7 @@ namespace EvviZo
 			this._rbtn_vac_vac2.Location = new Point(126, 114);
 			this._rbtn_vac_vac2.Size = new Size(110, 22);
 			this._rbtn_vac_vac2.Name = "rbtn_vac_vac2";
-			this._rbtn_vac_vac2.Text = "vac_vac2";
+			this._rbtn_vac_vac2.Text = "ワクチン2";
 			this._rbtn_vac_vac2.TabIndex = 13;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_vac_vac2);
 			//
@@ -2472,7 +2472,7 @@ namespace EvviZo
 			this._rbtn_vac_vac1.Location = new Point(244, 114);
 			this._rbtn_vac_vac1.Size = new Size(110, 22);
 			this._rbtn_vac_vac1.Name = "rbtn_vac_vac1";
-			this._rbtn_vac_vac1.Text = "vac_vac1";
+			this._rbtn_vac_vac1.Text = "ワクチン1";
 			this._rbtn_vac_vac1.TabIndex = 14;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_vac_vac1);
 			//
@@ -2481,7 +2481,7 @@ namespace EvviZo
 			this._Label17.Location = new Point(362, 114);
 			this._Label17.Size = new Size(110, 20);
 			this._Label17.Name = "Label17";
-			this._Label17.Text = "Label17";
+			this._Label17.Text = "";
 			this._Label17.TabIndex = 15;
 			this._pnl_dm_petrange.Controls.Add(this._Label17);
 			//
@@ -2490,7 +2490,7 @@ namespace EvviZo
 			this._lbl_info_dmsend.Location = new Point(8, 144);
 			this._lbl_info_dmsend.Size = new Size(110, 20);
 			this._lbl_info_dmsend.Name = "lbl_info_dmsend";
-			this._lbl_info_dmsend.Text = "info_dmsend";
+			this._lbl_info_dmsend.Text = "";
 			this._lbl_info_dmsend.TabIndex = 16;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_info_dmsend);
 			//
@@ -2499,7 +2499,7 @@ namespace EvviZo
 			this._lbl_normal_exist.Location = new Point(126, 144);
 			this._lbl_normal_exist.Size = new Size(110, 20);
 			this._lbl_normal_exist.Name = "lbl_normal_exist";
-			this._lbl_normal_exist.Text = "normal_exist";
+			this._lbl_normal_exist.Text = "前回検索結果あり";
 			this._lbl_normal_exist.TabIndex = 17;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_normal_exist);
 			//
@@ -2508,7 +2508,7 @@ namespace EvviZo
 			this._lbl_fila_exist.Location = new Point(244, 144);
 			this._lbl_fila_exist.Size = new Size(110, 20);
 			this._lbl_fila_exist.Name = "lbl_fila_exist";
-			this._lbl_fila_exist.Text = "fila_exist";
+			this._lbl_fila_exist.Text = "前回検索結果あり";
 			this._lbl_fila_exist.TabIndex = 18;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_fila_exist);
 			//
@@ -2573,7 +2573,7 @@ namespace EvviZo
 			this._lbl_vac_exist.Location = new Point(126, 204);
 			this._lbl_vac_exist.Size = new Size(110, 20);
 			this._lbl_vac_exist.Name = "lbl_vac_exist";
-			this._lbl_vac_exist.Text = "vac_exist";
+			this._lbl_vac_exist.Text = "前回検索結果あり";
 			this._lbl_vac_exist.TabIndex = 25;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_vac_exist);
 			//
@@ -2582,7 +2582,7 @@ namespace EvviZo
 			this._rbtn_nomi_none_medic.Location = new Point(244, 204);
 			this._rbtn_nomi_none_medic.Size = new Size(110, 22);
 			this._rbtn_nomi_none_medic.Name = "rbtn_nomi_none_medic";
-			this._rbtn_nomi_none_medic.Text = "nomi_none_medic";
+			this._rbtn_nomi_none_medic.Text = "未投薬";
 			this._rbtn_nomi_none_medic.TabIndex = 26;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_nomi_none_medic);
 			//
@@ -2591,7 +2591,7 @@ namespace EvviZo
 			this._rbtn_nomi_nextdate.Location = new Point(362, 204);
 			this._rbtn_nomi_nextdate.Size = new Size(110, 22);
 			this._rbtn_nomi_nextdate.Name = "rbtn_nomi_nextdate";
-			this._rbtn_nomi_nextdate.Text = "nomi_nextdate";
+			this._rbtn_nomi_nextdate.Text = "次回予定日";
 			this._rbtn_nomi_nextdate.TabIndex = 27;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_nomi_nextdate);
 			//
@@ -2600,7 +2600,7 @@ namespace EvviZo
 			this._rbtn_nomi_lastdate.Location = new Point(8, 234);
 			this._rbtn_nomi_lastdate.Size = new Size(110, 22);
 			this._rbtn_nomi_lastdate.Name = "rbtn_nomi_lastdate";
-			this._rbtn_nomi_lastdate.Text = "nomi_lastdate";
+			this._rbtn_nomi_lastdate.Text = "最終投薬日";
 			this._rbtn_nomi_lastdate.TabIndex = 28;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_nomi_lastdate);
 			//
@@ -2609,7 +2609,7 @@ namespace EvviZo
 			this._lbl_petkind_exist.Location = new Point(126, 234);
 			this._lbl_petkind_exist.Size = new Size(110, 20);
 			this._lbl_petkind_exist.Name = "lbl_petkind_exist";
-			this._lbl_petkind_exist.Text = "petkind_exist";
+			this._lbl_petkind_exist.Text = "前回検索結果あり";
 			this._lbl_petkind_exist.TabIndex = 29;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_petkind_exist);
 			//
@@ -2618,7 +2618,7 @@ namespace EvviZo
 			this._lbl_kyokenissue_exist.Location = new Point(244, 234);
 			this._lbl_kyokenissue_exist.Size = new Size(110, 20);
 			this._lbl_kyokenissue_exist.Name = "lbl_kyokenissue_exist";
-			this._lbl_kyokenissue_exist.Text = "kyokenissue_exist";
+			this._lbl_kyokenissue_exist.Text = "前回検索結果あり";
 			this._lbl_kyokenissue_exist.TabIndex = 30;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_kyokenissue_exist);
 			//
@@ -2627,7 +2627,7 @@ namespace EvviZo
 			this._lbl_kyoken_exist.Location = new Point(362, 234);
 			this._lbl_kyoken_exist.Size = new Size(110, 20);
 			this._lbl_kyoken_exist.Name = "lbl_kyoken_exist";
-			this._lbl_kyoken_exist.Text = "kyoken_exist";
+			this._lbl_kyoken_exist.Text = "前回検索結果あり";
 			this._lbl_kyoken_exist.TabIndex = 31;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_kyoken_exist);
 			//
@@ -2636,7 +2636,7 @@ namespace EvviZo
 			this._lbl_nomi_exist.Location = new Point(8, 264);
 			this._lbl_nomi_exist.Size = new Size(110, 20);
 			this._lbl_nomi_exist.Name = "lbl_nomi_exist";
-			this._lbl_nomi_exist.Text = "nomi_exist";
+			this._lbl_nomi_exist.Text = "前回検索結果あり";
 			this._lbl_nomi_exist.TabIndex = 32;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_nomi_exist);
 			//
@@ -2645,7 +2645,7 @@ namespace EvviZo
 			this._rbtn_kyoken_registdate.Location = new Point(126, 264);
 			this._rbtn_kyoken_registdate.Size = new Size(110, 22);
 			this._rbtn_kyoken_registdate.Name = "rbtn_kyoken_registdate";
-			this._rbtn_kyoken_registdate.Text = "kyoken_registdate";
+			this._rbtn_kyoken_registdate.Text = "登録日";
 			this._rbtn_kyoken_registdate.TabIndex = 33;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyoken_registdate);
 			//
@@ -2654,7 +2654,7 @@ namespace EvviZo
 			this._rbtn_kyoken_date.Location = new Point(244, 264);
 			this._rbtn_kyoken_date.Size = new Size(110, 22);
 			this._rbtn_kyoken_date.Name = "rbtn_kyoken_date";
-			this._rbtn_kyoken_date.Text = "kyoken_date";
+			this._rbtn_kyoken_date.Text = "接種日";
 			this._rbtn_kyoken_date.TabIndex = 34;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyoken_date);
 			//
@@ -2663,7 +2663,7 @@ namespace EvviZo
 			this._cbx_kyoken_contain_none_medic.Location = new Point(362, 264);
 			this._cbx_kyoken_contain_none_medic.Size = new Size(110, 22);
 			this._cbx_kyoken_contain_none_medic.Name = "cbx_kyoken_contain_none_medic";
-			this._cbx_kyoken_contain_none_medic.Text = "kyoken_contain_none_medic";
+			this._cbx_kyoken_contain_none_medic.Text = "未接種を含む";
 			this._cbx_kyoken_contain_none_medic.TabIndex = 35;
 			this._pnl_dm_petrange.Controls.Add(this._cbx_kyoken_contain_none_medic);
 			//
@@ -2672,7 +2672,7 @@ namespace EvviZo
 			this._Label20.Location = new Point(8, 294);
 			this._Label20.Size = new Size(110, 20);
 			this._Label20.Name = "Label20";
-			this._Label20.Text = "Label20";
+			this._Label20.Text = "～";
 			this._Label20.TabIndex = 36;
 			this._pnl_dm_petrange.Controls.Add(this._Label20);
 			//
@@ -2681,7 +2681,7 @@ namespace EvviZo
 			this._btn_petkind_user_enddate.Location = new Point(126, 294);
 			this._btn_petkind_user_enddate.Size = new Size(110, 28);
 			this._btn_petkind_user_enddate.Name = "btn_petkind_user_enddate";
-			this._btn_petkind_user_enddate.Text = "petkind_user_enddate";
+			this._btn_petkind_user_enddate.Text = "カレンダー";
 			this._btn_petkind_user_enddate.TabIndex = 37;
 			this._btn_petkind_user_enddate.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_petkind_user_enddate);
@@ -2691,7 +2691,7 @@ namespace EvviZo
 			this._btn_petkind_user_begindate.Location = new Point(244, 294);
 			this._btn_petkind_user_begindate.Size = new Size(110, 28);
 			this._btn_petkind_user_begindate.Name = "btn_petkind_user_begindate";
-			this._btn_petkind_user_begindate.Text = "petkind_user_begindate";
+			this._btn_petkind_user_begindate.Text = "カレンダー";
 			this._btn_petkind_user_begindate.TabIndex = 38;
 			this._btn_petkind_user_begindate.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_petkind_user_begindate);
@@ -2717,7 +2717,7 @@ namespace EvviZo
 			this._rbtn_petkind_userdef2_datename.Location = new Point(126, 324);
 			this._rbtn_petkind_userdef2_datename.Size = new Size(110, 22);
 			this._rbtn_petkind_userdef2_datename.Name = "rbtn_petkind_userdef2_datename";
-			this._rbtn_petkind_userdef2_datename.Text = "petkind_userdef2_datename";
+			this._rbtn_petkind_userdef2_datename.Text = "";
 			this._rbtn_petkind_userdef2_datename.TabIndex = 41;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_petkind_userdef2_datename);
 			//
@@ -2726,7 +2726,7 @@ namespace EvviZo
 			this._rbtn_petkind_userdef1_datename.Location = new Point(244, 324);
 			this._rbtn_petkind_userdef1_datename.Size = new Size(110, 22);
 			this._rbtn_petkind_userdef1_datename.Name = "rbtn_petkind_userdef1_datename";
-			this._rbtn_petkind_userdef1_datename.Text = "petkind_userdef1_datename";
+			this._rbtn_petkind_userdef1_datename.Text = "";
 			this._rbtn_petkind_userdef1_datename.TabIndex = 42;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_petkind_userdef1_datename);
 			//
@@ -2735,7 +2735,7 @@ namespace EvviZo
 			this._Label15.Location = new Point(362, 324);
 			this._Label15.Size = new Size(110, 20);
 			this._Label15.Name = "Label15";
-			this._Label15.Text = "Label15";
+			this._Label15.Text = "";
 			this._Label15.TabIndex = 43;
 			this._pnl_dm_petrange.Controls.Add(this._Label15);
 			//
@@ -2744,7 +2744,7 @@ namespace EvviZo
 			this._rbtn_petkind_birth_month.Location = new Point(8, 24);
 			this._rbtn_petkind_birth_month.Size = new Size(110, 22);
 			this._rbtn_petkind_birth_month.Name = "rbtn_petkind_birth_month";
-			this._rbtn_petkind_birth_month.Text = "petkind_birth_month";
+			this._rbtn_petkind_birth_month.Text = "誕生月";
 			this._rbtn_petkind_birth_month.TabIndex = 0;
 			this._pnl_petkind_birth_month.Controls.Add(this._rbtn_petkind_birth_month);
 			//
@@ -2753,7 +2753,7 @@ namespace EvviZo
 			this._btn_petkind_birthrange_enddate.Location = new Point(8, 354);
 			this._btn_petkind_birthrange_enddate.Size = new Size(110, 28);
 			this._btn_petkind_birthrange_enddate.Name = "btn_petkind_birthrange_enddate";
-			this._btn_petkind_birthrange_enddate.Text = "petkind_birthrange_enddate";
+			this._btn_petkind_birthrange_enddate.Text = "カレンダー";
 			this._btn_petkind_birthrange_enddate.TabIndex = 44;
 			this._btn_petkind_birthrange_enddate.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_petkind_birthrange_enddate);
@@ -2763,7 +2763,7 @@ namespace EvviZo
 			this._rbtn_petkind_birth_range.Location = new Point(8, 24);
 			this._rbtn_petkind_birth_range.Size = new Size(110, 22);
 			this._rbtn_petkind_birth_range.Name = "rbtn_petkind_birth_range";
-			this._rbtn_petkind_birth_range.Text = "petkind_birth_range";
+			this._rbtn_petkind_birth_range.Text = "生年月日";
 			this._rbtn_petkind_birth_range.TabIndex = 0;
 			this._pnl_petkind_birth_range.Controls.Add(this._rbtn_petkind_birth_range);
 			//
@@ -2772,7 +2772,7 @@ namespace EvviZo
 			this._btn_petkind_birthrange_begindate.Location = new Point(126, 354);
 			this._btn_petkind_birthrange_begindate.Size = new Size(110, 28);
 			this._btn_petkind_birthrange_begindate.Name = "btn_petkind_birthrange_begindate";
-			this._btn_petkind_birthrange_begindate.Text = "petkind_birthrange_begindate";
+			this._btn_petkind_birthrange_begindate.Text = "カレンダー";
 			this._btn_petkind_birthrange_begindate.TabIndex = 45;
 			this._btn_petkind_birthrange_begindate.UseVisualStyleBackColor = true;
 			this._pnl_dm_petrange.Controls.Add(this._btn_petkind_birthrange_begindate);
@@ -2798,7 +2798,7 @@ namespace EvviZo
 			this._rbtn_petkind_age_range.Location = new Point(8, 24);
 			this._rbtn_petkind_age_range.Size = new Size(110, 22);
 			this._rbtn_petkind_age_range.Name = "rbtn_petkind_age_range";
-			this._rbtn_petkind_age_range.Text = "petkind_age_range";
+			this._rbtn_petkind_age_range.Text = "年齢";
 			this._rbtn_petkind_age_range.TabIndex = 0;
 			this._pnl_petkind_age_range.Controls.Add(this._rbtn_petkind_age_range);
 			//
@@ -2807,7 +2807,7 @@ namespace EvviZo
 			this._rbtn_petkind_age_all.Location = new Point(8, 384);
 			this._rbtn_petkind_age_all.Size = new Size(110, 22);
 			this._rbtn_petkind_age_all.Name = "rbtn_petkind_age_all";
-			this._rbtn_petkind_age_all.Text = "petkind_age_all";
+			this._rbtn_petkind_age_all.Text = "全て";
 			this._rbtn_petkind_age_all.TabIndex = 48;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_petkind_age_all);
 			//
@@ -2816,7 +2816,7 @@ namespace EvviZo
 			this._rbtn_kyoken_none_medic.Location = new Point(126, 384);
 			this._rbtn_kyoken_none_medic.Size = new Size(110, 22);
 			this._rbtn_kyoken_none_medic.Name = "rbtn_kyoken_none_medic";
-			this._rbtn_kyoken_none_medic.Text = "kyoken_none_medic";
+			this._rbtn_kyoken_none_medic.Text = "未接種";
 			this._rbtn_kyoken_none_medic.TabIndex = 49;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyoken_none_medic);
 			//
@@ -2833,7 +2833,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_registdate.Location = new Point(362, 384);
 			this._rbtn_kyokenissue_registdate.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_registdate.Name = "rbtn_kyokenissue_registdate";
-			this._rbtn_kyokenissue_registdate.Text = "kyokenissue_registdate";
+			this._rbtn_kyokenissue_registdate.Text = "登録日";
 			this._rbtn_kyokenissue_registdate.TabIndex = 51;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyokenissue_registdate);
 			//
@@ -2842,7 +2842,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_date.Location = new Point(8, 414);
 			this._rbtn_kyokenissue_date.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_date.Name = "rbtn_kyokenissue_date";
-			this._rbtn_kyokenissue_date.Text = "kyokenissue_date";
+			this._rbtn_kyokenissue_date.Text = "交付日";
 			this._rbtn_kyokenissue_date.TabIndex = 52;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyokenissue_date);
 			//
@@ -2851,7 +2851,7 @@ namespace EvviZo
 			this._lbl_kyokenissue_msg.Location = new Point(126, 414);
 			this._lbl_kyokenissue_msg.Size = new Size(110, 20);
 			this._lbl_kyokenissue_msg.Name = "lbl_kyokenissue_msg";
-			this._lbl_kyokenissue_msg.Text = "kyokenissue_msg";
+			this._lbl_kyokenissue_msg.Text = "";
 			this._lbl_kyokenissue_msg.TabIndex = 53;
 			this._pnl_dm_petrange.Controls.Add(this._lbl_kyokenissue_msg);
 			//
@@ -2860,7 +2860,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_none_deputy.Location = new Point(244, 414);
 			this._rbtn_kyokenissue_none_deputy.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_none_deputy.Name = "rbtn_kyokenissue_none_deputy";
-			this._rbtn_kyokenissue_none_deputy.Text = "kyokenissue_none_deputy";
+			this._rbtn_kyokenissue_none_deputy.Text = "代行なし";
 			this._rbtn_kyokenissue_none_deputy.TabIndex = 54;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyokenissue_none_deputy);
 			//
@@ -2869,7 +2869,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_deputy.Location = new Point(8, 24);
 			this._rbtn_kyokenissue_deputy.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_deputy.Name = "rbtn_kyokenissue_deputy";
-			this._rbtn_kyokenissue_deputy.Text = "kyokenissue_deputy";
+			this._rbtn_kyokenissue_deputy.Text = "代行あり";
 			this._rbtn_kyokenissue_deputy.TabIndex = 0;
 			this._gbx_kyokenissue_deputy.Controls.Add(this._rbtn_kyokenissue_deputy);
 			//
@@ -2878,7 +2878,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_both_deputy.Location = new Point(362, 414);
 			this._rbtn_kyokenissue_both_deputy.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_both_deputy.Name = "rbtn_kyokenissue_both_deputy";
-			this._rbtn_kyokenissue_both_deputy.Text = "kyokenissue_both_deputy";
+			this._rbtn_kyokenissue_both_deputy.Text = "両方";
 			this._rbtn_kyokenissue_both_deputy.TabIndex = 55;
 			this._pnl_dm_petrange.Controls.Add(this._rbtn_kyokenissue_both_deputy);
 			//
@@ -2896,7 +2896,7 @@ namespace EvviZo
 			this._cbx_orderby_priority_area.Location = new Point(126, 24);
 			this._cbx_orderby_priority_area.Size = new Size(110, 22);
 			this._cbx_orderby_priority_area.Name = "cbx_orderby_priority_area";
-			this._cbx_orderby_priority_area.Text = "orderby_priority_area";
+			this._cbx_orderby_priority_area.Text = "地区を優先";
 			this._cbx_orderby_priority_area.TabIndex = 1;
 			this._pnl_kyokenissue_area.Controls.Add(this._cbx_orderby_priority_area);
 			//
@@ -2905,7 +2905,7 @@ namespace EvviZo
 			this._rbtn_orderby_inject_no.Location = new Point(244, 24);
 			this._rbtn_orderby_inject_no.Size = new Size(110, 22);
 			this._rbtn_orderby_inject_no.Name = "rbtn_orderby_inject_no";
-			this._rbtn_orderby_inject_no.Text = "orderby_inject_no";
+			this._rbtn_orderby_inject_no.Text = "注射番号順";
 			this._rbtn_orderby_inject_no.TabIndex = 2;
 			this._pnl_kyokenissue_area.Controls.Add(this._rbtn_orderby_inject_no);
 			//
@@ -2914,7 +2914,7 @@ namespace EvviZo
 			this._Label22.Location = new Point(362, 24);
 			this._Label22.Size = new Size(110, 20);
 			this._Label22.Name = "Label22";
-			this._Label22.Text = "Label22";
+			this._Label22.Text = "";
 			this._Label22.TabIndex = 3;
 			this._pnl_kyokenissue_area.Controls.Add(this._Label22);
 			//
@@ -2923,7 +2923,7 @@ namespace EvviZo
 			this._cbx_petkind_sex_fs.Location = new Point(8, 54);
 			this._cbx_petkind_sex_fs.Size = new Size(110, 22);
 			this._cbx_petkind_sex_fs.Name = "cbx_petkind_sex_fs";
-			this._cbx_petkind_sex_fs.Text = "petkind_sex_fs";
+			this._cbx_petkind_sex_fs.Text = "メス(避妊)";
 			this._cbx_petkind_sex_fs.TabIndex = 4;
 			this._pnl_kyokenissue_area.Controls.Add(this._cbx_petkind_sex_fs);
 			//
@@ -2932,7 +2932,7 @@ namespace EvviZo
 			this._cbx_petkind_sex_f.Location = new Point(126, 54);
 			this._cbx_petkind_sex_f.Size = new Size(110, 22);
 			this._cbx_petkind_sex_f.Name = "cbx_petkind_sex_f";
-			this._cbx_petkind_sex_f.Text = "petkind_sex_f";
+			this._cbx_petkind_sex_f.Text = "メス";
 			this._cbx_petkind_sex_f.TabIndex = 5;
 			this._pnl_kyokenissue_area.Controls.Add(this._cbx_petkind_sex_f);
 			//
@@ -2941,7 +2941,7 @@ namespace EvviZo
 			this._cbx_petkind_sex_mc.Location = new Point(244, 54);
 			this._cbx_petkind_sex_mc.Size = new Size(110, 22);
 			this._cbx_petkind_sex_mc.Name = "cbx_petkind_sex_mc";
-			this._cbx_petkind_sex_mc.Text = "petkind_sex_mc";
+			this._cbx_petkind_sex_mc.Text = "オス(去勢)";
 			this._cbx_petkind_sex_mc.TabIndex = 6;
 			this._pnl_kyokenissue_area.Controls.Add(this._cbx_petkind_sex_mc);
 			//
@@ -2950,7 +2950,7 @@ namespace EvviZo
 			this._cbx_petkind_sex_m.Location = new Point(362, 54);
 			this._cbx_petkind_sex_m.Size = new Size(110, 22);
 			this._cbx_petkind_sex_m.Name = "cbx_petkind_sex_m";
-			this._cbx_petkind_sex_m.Text = "petkind_sex_m";
+			this._cbx_petkind_sex_m.Text = "オス";
 			this._cbx_petkind_sex_m.TabIndex = 7;
 			this._pnl_kyokenissue_area.Controls.Add(this._cbx_petkind_sex_m);
 			//
@@ -2959,7 +2959,7 @@ namespace EvviZo
 			this._cbx_petkind_sex_all.Location = new Point(8, 84);
 			this._cbx_petkind_sex_all.Size = new Size(110, 22);
 			this._cbx_petkind_sex_all.Name = "cbx_petkind_sex_all";
-			this._cbx_petkind_sex_all.Text = "petkind_sex_all";
+			this._cbx_petkind_sex_all.Text = "全て";
 			this._cbx_petkind_sex_all.TabIndex = 8;
 			this._pnl_kyokenissue_area.Controls.Add(this._cbx_petkind_sex_all);
 			//
@@ -2974,21 +2974,21 @@ namespace EvviZo
 			// C1DockingTabPage11
 			//
 			this._C1DockingTabPage11.Name = "C1DockingTabPage11";
-			this._C1DockingTabPage11.Text = "C1DockingTabPage11";
+			this._C1DockingTabPage11.Text = "";
 			this._C1DockingTabPage11.AutoScroll = true;
 			this._c1tab_petkind_searchtype.Controls.Add(this._C1DockingTabPage11);
 			//
 			// C1DockingTabPage12
 			//
 			this._C1DockingTabPage12.Name = "C1DockingTabPage12";
-			this._C1DockingTabPage12.Text = "C1DockingTabPage12";
+			this._C1DockingTabPage12.Text = "";
 			this._C1DockingTabPage12.AutoScroll = true;
 			this._c1tab_petkind_searchtype.Controls.Add(this._C1DockingTabPage12);
 			//
 			// C1DockingTabPage13
 			//
 			this._C1DockingTabPage13.Name = "C1DockingTabPage13";
-			this._C1DockingTabPage13.Text = "C1DockingTabPage13";
+			this._C1DockingTabPage13.Text = "";
 			this._C1DockingTabPage13.AutoScroll = true;
 			this._c1tab_petkind_searchtype.Controls.Add(this._C1DockingTabPage13);
 			//
@@ -3014,7 +3014,7 @@ namespace EvviZo
 			this._lbl_petkind_birth_month.Location = new Point(244, 24);
 			this._lbl_petkind_birth_month.Size = new Size(110, 20);
 			this._lbl_petkind_birth_month.Name = "lbl_petkind_birth_month";
-			this._lbl_petkind_birth_month.Text = "petkind_birth_month";
+			this._lbl_petkind_birth_month.Text = "月";
 			this._lbl_petkind_birth_month.TabIndex = 2;
 			this._pnl_petkind_birth_month.Controls.Add(this._lbl_petkind_birth_month);
 			//
@@ -3041,7 +3041,7 @@ namespace EvviZo
 			this._lbl_petkind_age_range.Location = new Point(126, 24);
 			this._lbl_petkind_age_range.Size = new Size(110, 20);
 			this._lbl_petkind_age_range.Name = "lbl_petkind_age_range";
-			this._lbl_petkind_age_range.Text = "petkind_age_range";
+			this._lbl_petkind_age_range.Text = "歳";
 			this._lbl_petkind_age_range.TabIndex = 1;
 			this._pnl_petkind_age_range.Controls.Add(this._lbl_petkind_age_range);
 			//
@@ -3058,7 +3058,7 @@ namespace EvviZo
 			this._btn_dm_send_none_exclude.Location = new Point(362, 24);
 			this._btn_dm_send_none_exclude.Size = new Size(110, 28);
 			this._btn_dm_send_none_exclude.Name = "btn_dm_send_none_exclude";
-			this._btn_dm_send_none_exclude.Text = "dm_send_none_exclude";
+			this._btn_dm_send_none_exclude.Text = "未送付を除外";
 			this._btn_dm_send_none_exclude.TabIndex = 3;
 			this._btn_dm_send_none_exclude.UseVisualStyleBackColor = true;
 			this._pnl_petkind_age_range.Controls.Add(this._btn_dm_send_none_exclude);
@@ -3068,7 +3068,7 @@ namespace EvviZo
 			this._lbl_unpaid_exist.Location = new Point(8, 54);
 			this._lbl_unpaid_exist.Size = new Size(110, 20);
 			this._lbl_unpaid_exist.Name = "lbl_unpaid_exist";
-			this._lbl_unpaid_exist.Text = "unpaid_exist";
+			this._lbl_unpaid_exist.Text = "前回検索結果あり";
 			this._lbl_unpaid_exist.TabIndex = 4;
 			this._pnl_petkind_age_range.Controls.Add(this._lbl_unpaid_exist);
 			//
@@ -3078,7 +3078,7 @@ namespace EvviZo
 			this._GroupBox25.Size = new Size(480, 230);
 			this._GroupBox25.AutoSize = false;
 			this._GroupBox25.Name = "GroupBox25";
-			this._GroupBox25.Text = "GroupBox25";
+			this._GroupBox25.Text = "";
 			this._GroupBox25.TabIndex = 3;
 			this._C1DockingTabPage13.Controls.Add(this._GroupBox25);
 			//
@@ -3104,7 +3104,7 @@ namespace EvviZo
 			this._btn_list_lastvisit_begindate.Location = new Point(126, 24);
 			this._btn_list_lastvisit_begindate.Size = new Size(110, 28);
 			this._btn_list_lastvisit_begindate.Name = "btn_list_lastvisit_begindate";
-			this._btn_list_lastvisit_begindate.Text = "list_lastvisit_begindate";
+			this._btn_list_lastvisit_begindate.Text = "カレンダー";
 			this._btn_list_lastvisit_begindate.TabIndex = 1;
 			this._btn_list_lastvisit_begindate.UseVisualStyleBackColor = true;
 			this._pnl_list_lastvisit.Controls.Add(this._btn_list_lastvisit_begindate);
@@ -3139,7 +3139,7 @@ namespace EvviZo
 			this._Label26.Location = new Point(8, 24);
 			this._Label26.Size = new Size(110, 20);
 			this._Label26.Name = "Label26";
-			this._Label26.Text = "Label26";
+			this._Label26.Text = "";
 			this._Label26.TabIndex = 0;
 			this._Panel11.Controls.Add(this._Label26);
 			//
@@ -3148,7 +3148,7 @@ namespace EvviZo
 			this._cbx_list_lastvisit.Location = new Point(8, 54);
 			this._cbx_list_lastvisit.Size = new Size(110, 22);
 			this._cbx_list_lastvisit.Name = "cbx_list_lastvisit";
-			this._cbx_list_lastvisit.Text = "list_lastvisit";
+			this._cbx_list_lastvisit.Text = "最終来院日";
 			this._cbx_list_lastvisit.TabIndex = 4;
 			this._pnl_list_lastvisit.Controls.Add(this._cbx_list_lastvisit);
 			//
@@ -3174,7 +3174,7 @@ namespace EvviZo
 			this._cbx_list_custtype.Location = new Point(126, 24);
 			this._cbx_list_custtype.Size = new Size(110, 22);
 			this._cbx_list_custtype.Name = "cbx_list_custtype";
-			this._cbx_list_custtype.Text = "list_custtype";
+			this._cbx_list_custtype.Text = "顧客区分";
 			this._cbx_list_custtype.TabIndex = 1;
 			this._pnl_list_custtype.Controls.Add(this._cbx_list_custtype);
 			//
@@ -3198,14 +3198,14 @@ namespace EvviZo
 			// C1DockingTabPage14
 			//
 			this._C1DockingTabPage14.Name = "C1DockingTabPage14";
-			this._C1DockingTabPage14.Text = "C1DockingTabPage14";
+			this._C1DockingTabPage14.Text = "顧客番号";
 			this._C1DockingTabPage14.AutoScroll = true;
 			this._c1tab_list_search_type.Controls.Add(this._C1DockingTabPage14);
 			//
 			// C1DockingTabPage15
 			//
 			this._C1DockingTabPage15.Name = "C1DockingTabPage15";
-			this._C1DockingTabPage15.Text = "C1DockingTabPage15";
+			this._C1DockingTabPage15.Text = "カナ";
 			this._C1DockingTabPage15.AutoScroll = true;
 			this._c1tab_list_search_type.Controls.Add(this._C1DockingTabPage15);
 			//
@@ -3214,7 +3214,7 @@ namespace EvviZo
 			this._Label25.Location = new Point(8, 24);
 			this._Label25.Size = new Size(110, 20);
 			this._Label25.Name = "Label25";
-			this._Label25.Text = "Label25";
+			this._Label25.Text = "";
 			this._Label25.TabIndex = 0;
 			this._C1DockingTabPage15.Controls.Add(this._Label25);
 			//
@@ -3223,7 +3223,7 @@ namespace EvviZo
 			this._rbtn_list_cust_no_all.Location = new Point(126, 24);
 			this._rbtn_list_cust_no_all.Size = new Size(110, 22);
 			this._rbtn_list_cust_no_all.Name = "rbtn_list_cust_no_all";
-			this._rbtn_list_cust_no_all.Text = "list_cust_no_all";
+			this._rbtn_list_cust_no_all.Text = "全て";
 			this._rbtn_list_cust_no_all.TabIndex = 1;
 			this._C1DockingTabPage15.Controls.Add(this._rbtn_list_cust_no_all);
 			//
@@ -3232,7 +3232,7 @@ namespace EvviZo
 			this._Label24.Location = new Point(244, 24);
 			this._Label24.Size = new Size(110, 20);
 			this._Label24.Name = "Label24";
-			this._Label24.Text = "Label24";
+			this._Label24.Text = "";
 			this._Label24.TabIndex = 2;
 			this._C1DockingTabPage15.Controls.Add(this._Label24);
 			//
@@ -3241,7 +3241,7 @@ namespace EvviZo
 			this._rbtn_list_cust_no_range.Location = new Point(8, 24);
 			this._rbtn_list_cust_no_range.Size = new Size(110, 22);
 			this._rbtn_list_cust_no_range.Name = "rbtn_list_cust_no_range";
-			this._rbtn_list_cust_no_range.Text = "list_cust_no_range";
+			this._rbtn_list_cust_no_range.Text = "範囲指定";
 			this._rbtn_list_cust_no_range.TabIndex = 0;
 			this._pnl_list_cust_no_range.Controls.Add(this._rbtn_list_cust_no_range);
 			//
@@ -3258,7 +3258,7 @@ namespace EvviZo
 			this._rbtn_list_cust_no_after.Location = new Point(8, 54);
 			this._rbtn_list_cust_no_after.Size = new Size(110, 22);
 			this._rbtn_list_cust_no_after.Name = "rbtn_list_cust_no_after";
-			this._rbtn_list_cust_no_after.Text = "list_cust_no_after";
+			this._rbtn_list_cust_no_after.Text = "指定番号以降";
 			this._rbtn_list_cust_no_after.TabIndex = 4;
 			this._C1DockingTabPage15.Controls.Add(this._rbtn_list_cust_no_after);
 			//
@@ -3283,7 +3283,7 @@ namespace EvviZo
 			this._Label28.Location = new Point(362, 54);
 			this._Label28.Size = new Size(110, 20);
 			this._Label28.Name = "Label28";
-			this._Label28.Text = "Label28";
+			this._Label28.Text = "";
 			this._Label28.TabIndex = 7;
 			this._C1DockingTabPage15.Controls.Add(this._Label28);
 			//
@@ -3292,7 +3292,7 @@ namespace EvviZo
 			this._lbl_user5_exist.Location = new Point(8, 84);
 			this._lbl_user5_exist.Size = new Size(110, 20);
 			this._lbl_user5_exist.Name = "lbl_user5_exist";
-			this._lbl_user5_exist.Text = "user5_exist";
+			this._lbl_user5_exist.Text = "登録済み";
 			this._lbl_user5_exist.TabIndex = 8;
 			this._C1DockingTabPage15.Controls.Add(this._lbl_user5_exist);
 			//
@@ -3301,7 +3301,7 @@ namespace EvviZo
 			this._lbl_user4_exist.Location = new Point(126, 84);
 			this._lbl_user4_exist.Size = new Size(110, 20);
 			this._lbl_user4_exist.Name = "lbl_user4_exist";
-			this._lbl_user4_exist.Text = "user4_exist";
+			this._lbl_user4_exist.Text = "登録済み";
 			this._lbl_user4_exist.TabIndex = 9;
 			this._C1DockingTabPage15.Controls.Add(this._lbl_user4_exist);
 			//
@@ -3310,7 +3310,7 @@ namespace EvviZo
 			this._lbl_user3_exist.Location = new Point(244, 84);
 			this._lbl_user3_exist.Size = new Size(110, 20);
 			this._lbl_user3_exist.Name = "lbl_user3_exist";
-			this._lbl_user3_exist.Text = "user3_exist";
+			this._lbl_user3_exist.Text = "登録済み";
 			this._lbl_user3_exist.TabIndex = 10;
 			this._C1DockingTabPage15.Controls.Add(this._lbl_user3_exist);
 			//
@@ -3319,7 +3319,7 @@ namespace EvviZo
 			this._lbl_user2_exist.Location = new Point(362, 84);
 			this._lbl_user2_exist.Size = new Size(110, 20);
 			this._lbl_user2_exist.Name = "lbl_user2_exist";
-			this._lbl_user2_exist.Text = "user2_exist";
+			this._lbl_user2_exist.Text = "登録済み";
 			this._lbl_user2_exist.TabIndex = 11;
 			this._C1DockingTabPage15.Controls.Add(this._lbl_user2_exist);
 			//
@@ -3328,7 +3328,7 @@ namespace EvviZo
 			this._lbl_user1_exist.Location = new Point(8, 114);
 			this._lbl_user1_exist.Size = new Size(110, 20);
 			this._lbl_user1_exist.Name = "lbl_user1_exist";
-			this._lbl_user1_exist.Text = "user1_exist";
+			this._lbl_user1_exist.Text = "登録済み";
 			this._lbl_user1_exist.TabIndex = 12;
 			this._C1DockingTabPage15.Controls.Add(this._lbl_user1_exist);
 			//
@@ -3337,7 +3337,7 @@ namespace EvviZo
 			this._rbtn_list_kana_all.Location = new Point(126, 114);
 			this._rbtn_list_kana_all.Size = new Size(110, 22);
 			this._rbtn_list_kana_all.Name = "rbtn_list_kana_all";
-			this._rbtn_list_kana_all.Text = "list_kana_all";
+			this._rbtn_list_kana_all.Text = "全て";
 			this._rbtn_list_kana_all.TabIndex = 13;
 			this._C1DockingTabPage15.Controls.Add(this._rbtn_list_kana_all);
 			//
@@ -3346,7 +3346,7 @@ namespace EvviZo
 			this._Label40.Location = new Point(244, 114);
 			this._Label40.Size = new Size(110, 20);
 			this._Label40.Name = "Label40";
-			this._Label40.Text = "Label40";
+			this._Label40.Text = "";
 			this._Label40.TabIndex = 14;
 			this._C1DockingTabPage15.Controls.Add(this._Label40);
 			//
@@ -3355,7 +3355,7 @@ namespace EvviZo
 			this._rbtn_list_kana_range.Location = new Point(8, 24);
 			this._rbtn_list_kana_range.Size = new Size(110, 22);
 			this._rbtn_list_kana_range.Name = "rbtn_list_kana_range";
-			this._rbtn_list_kana_range.Text = "list_kana_range";
+			this._rbtn_list_kana_range.Text = "範囲指定";
 			this._rbtn_list_kana_range.TabIndex = 0;
 			this._pnl_list_kana_range.Controls.Add(this._rbtn_list_kana_range);
 			//
@@ -3381,7 +3381,7 @@ namespace EvviZo
 			this._GroupBox26.Size = new Size(480, 230);
 			this._GroupBox26.AutoSize = false;
 			this._GroupBox26.Name = "GroupBox26";
-			this._GroupBox26.Text = "GroupBox26";
+			this._GroupBox26.Text = "";
 			this._GroupBox26.TabIndex = 17;
 			this._C1DockingTabPage15.Controls.Add(this._GroupBox26);
 			//
@@ -3408,7 +3408,7 @@ namespace EvviZo
 			this._Label31.Location = new Point(126, 24);
 			this._Label31.Size = new Size(110, 20);
 			this._Label31.Name = "Label31";
-			this._Label31.Text = "Label31";
+			this._Label31.Text = "動物の状態";
 			this._Label31.TabIndex = 1;
 			this._pnl_list_kana_range.Controls.Add(this._Label31);
 			//
@@ -3417,7 +3417,7 @@ namespace EvviZo
 			this._cbx_list_pet_lost.Location = new Point(244, 24);
 			this._cbx_list_pet_lost.Size = new Size(110, 22);
 			this._cbx_list_pet_lost.Name = "cbx_list_pet_lost";
-			this._cbx_list_pet_lost.Text = "list_pet_lost";
+			this._cbx_list_pet_lost.Text = "行方不明";
 			this._cbx_list_pet_lost.TabIndex = 2;
 			this._pnl_list_kana_range.Controls.Add(this._cbx_list_pet_lost);
 			//
@@ -3426,7 +3426,7 @@ namespace EvviZo
 			this._cbx_list_pet_dead.Location = new Point(362, 24);
 			this._cbx_list_pet_dead.Size = new Size(110, 22);
 			this._cbx_list_pet_dead.Name = "cbx_list_pet_dead";
-			this._cbx_list_pet_dead.Text = "list_pet_dead";
+			this._cbx_list_pet_dead.Text = "死亡";
 			this._cbx_list_pet_dead.TabIndex = 3;
 			this._pnl_list_kana_range.Controls.Add(this._cbx_list_pet_dead);
 			//
@@ -3435,7 +3435,7 @@ namespace EvviZo
 			this._cbx_list_pet_alive.Location = new Point(8, 54);
 			this._cbx_list_pet_alive.Size = new Size(110, 22);
 			this._cbx_list_pet_alive.Name = "cbx_list_pet_alive";
-			this._cbx_list_pet_alive.Text = "list_pet_alive";
+			this._cbx_list_pet_alive.Text = "生存";
 			this._cbx_list_pet_alive.TabIndex = 4;
 			this._pnl_list_kana_range.Controls.Add(this._cbx_list_pet_alive);
 			//
@@ -3444,7 +3444,7 @@ namespace EvviZo
 			this._cbx_list_pet_all.Location = new Point(126, 54);
 			this._cbx_list_pet_all.Size = new Size(110, 22);
 			this._cbx_list_pet_all.Name = "cbx_list_pet_all";
-			this._cbx_list_pet_all.Text = "list_pet_all";
+			this._cbx_list_pet_all.Text = "全て";
 			this._cbx_list_pet_all.TabIndex = 5;
 			this._pnl_list_kana_range.Controls.Add(this._cbx_list_pet_all);
 			//
@@ -3462,7 +3462,7 @@ namespace EvviZo
 			this._lbl_list_kana_exist.Location = new Point(8, 24);
 			this._lbl_list_kana_exist.Size = new Size(110, 20);
 			this._lbl_list_kana_exist.Name = "lbl_list_kana_exist";
-			this._lbl_list_kana_exist.Text = "list_kana_exist";
+			this._lbl_list_kana_exist.Text = "前回検索結果あり";
 			this._lbl_list_kana_exist.TabIndex = 0;
 			this._Panel12.Controls.Add(this._lbl_list_kana_exist);
 			//
@@ -3471,7 +3471,7 @@ namespace EvviZo
 			this._Label38.Location = new Point(126, 24);
 			this._Label38.Size = new Size(110, 20);
 			this._Label38.Name = "Label38";
-			this._Label38.Text = "Label38";
+			this._Label38.Text = "カナ別リスト";
 			this._Label38.TabIndex = 1;
 			this._Panel12.Controls.Add(this._Label38);
 			//
@@ -3480,7 +3480,7 @@ namespace EvviZo
 			this._btn_list_kana_new.Location = new Point(244, 24);
 			this._btn_list_kana_new.Size = new Size(110, 28);
 			this._btn_list_kana_new.Name = "btn_list_kana_new";
-			this._btn_list_kana_new.Text = "list_kana_new";
+			this._btn_list_kana_new.Text = "新規検索";
 			this._btn_list_kana_new.TabIndex = 2;
 			this._btn_list_kana_new.UseVisualStyleBackColor = true;
 			this._Panel12.Controls.Add(this._btn_list_kana_new);
@@ -3490,7 +3490,7 @@ namespace EvviZo
 			this._btn_list_kana_searched.Location = new Point(362, 24);
 			this._btn_list_kana_searched.Size = new Size(110, 28);
 			this._btn_list_kana_searched.Name = "btn_list_kana_searched";
-			this._btn_list_kana_searched.Text = "list_kana_searched";
+			this._btn_list_kana_searched.Text = "前回検索結果";
 			this._btn_list_kana_searched.TabIndex = 3;
 			this._btn_list_kana_searched.UseVisualStyleBackColor = true;
 			this._Panel12.Controls.Add(this._btn_list_kana_searched);
@@ -3509,7 +3509,7 @@ namespace EvviZo
 			this._lbl_list_cust_no_exist.Location = new Point(8, 24);
 			this._lbl_list_cust_no_exist.Size = new Size(110, 20);
 			this._lbl_list_cust_no_exist.Name = "lbl_list_cust_no_exist";
-			this._lbl_list_cust_no_exist.Text = "list_cust_no_exist";
+			this._lbl_list_cust_no_exist.Text = "前回検索結果あり";
 			this._lbl_list_cust_no_exist.TabIndex = 0;
 			this._Panel10.Controls.Add(this._lbl_list_cust_no_exist);
 			//
@@ -3518,7 +3518,7 @@ namespace EvviZo
 			this._Label36.Location = new Point(126, 24);
 			this._Label36.Size = new Size(110, 20);
 			this._Label36.Name = "Label36";
-			this._Label36.Text = "Label36";
+			this._Label36.Text = "顧客番号別リスト";
 			this._Label36.TabIndex = 1;
 			this._Panel10.Controls.Add(this._Label36);
 			//
@@ -3527,7 +3527,7 @@ namespace EvviZo
 			this._btn_list_cust_no_new.Location = new Point(244, 24);
 			this._btn_list_cust_no_new.Size = new Size(110, 28);
 			this._btn_list_cust_no_new.Name = "btn_list_cust_no_new";
-			this._btn_list_cust_no_new.Text = "list_cust_no_new";
+			this._btn_list_cust_no_new.Text = "新規検索";
 			this._btn_list_cust_no_new.TabIndex = 2;
 			this._btn_list_cust_no_new.UseVisualStyleBackColor = true;
 			this._Panel10.Controls.Add(this._btn_list_cust_no_new);
@@ -3537,7 +3537,7 @@ namespace EvviZo
 			this._btn_list_cust_no_searched.Location = new Point(362, 24);
 			this._btn_list_cust_no_searched.Size = new Size(110, 28);
 			this._btn_list_cust_no_searched.Name = "btn_list_cust_no_searched";
-			this._btn_list_cust_no_searched.Text = "list_cust_no_searched";
+			this._btn_list_cust_no_searched.Text = "前回検索結果";
 			this._btn_list_cust_no_searched.TabIndex = 3;
 			this._btn_list_cust_no_searched.UseVisualStyleBackColor = true;
 			this._Panel10.Controls.Add(this._btn_list_cust_no_searched);
@@ -3553,21 +3553,21 @@ namespace EvviZo
 			// C1DockingTabPage16
 			//
 			this._C1DockingTabPage16.Name = "C1DockingTabPage16";
-			this._C1DockingTabPage16.Text = "C1DockingTabPage16";
+			this._C1DockingTabPage16.Text = "";
 			this._C1DockingTabPage16.AutoScroll = true;
 			this._c1tab_target_cust.Controls.Add(this._C1DockingTabPage16);
 			//
 			// C1DockingTabPage17
 			//
 			this._C1DockingTabPage17.Name = "C1DockingTabPage17";
-			this._C1DockingTabPage17.Text = "C1DockingTabPage17";
+			this._C1DockingTabPage17.Text = "";
 			this._C1DockingTabPage17.AutoScroll = true;
 			this._c1tab_target_cust.Controls.Add(this._C1DockingTabPage17);
 			//
 			// C1DockingTabPage18
 			//
 			this._C1DockingTabPage18.Name = "C1DockingTabPage18";
-			this._C1DockingTabPage18.Text = "C1DockingTabPage18";
+			this._C1DockingTabPage18.Text = "";
 			this._C1DockingTabPage18.AutoScroll = true;
 			this._c1tab_target_cust.Controls.Add(this._C1DockingTabPage18);
 			//
@@ -3585,7 +3585,7 @@ namespace EvviZo
 			this._lbl_info_list_lastvisit.Location = new Point(8, 24);
 			this._lbl_info_list_lastvisit.Size = new Size(110, 20);
 			this._lbl_info_list_lastvisit.Name = "lbl_info_list_lastvisit";
-			this._lbl_info_list_lastvisit.Text = "info_list_lastvisit";
+			this._lbl_info_list_lastvisit.Text = "";
 			this._lbl_info_list_lastvisit.TabIndex = 0;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_list_lastvisit);
 			//
@@ -3594,7 +3594,7 @@ namespace EvviZo
 			this._lbl_info_dm_petrange.Location = new Point(126, 24);
 			this._lbl_info_dm_petrange.Size = new Size(110, 20);
 			this._lbl_info_dm_petrange.Name = "lbl_info_dm_petrange";
-			this._lbl_info_dm_petrange.Text = "info_dm_petrange";
+			this._lbl_info_dm_petrange.Text = "";
 			this._lbl_info_dm_petrange.TabIndex = 1;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_petrange);
 			//
@@ -3603,7 +3603,7 @@ namespace EvviZo
 			this._lbl_info_dm_lastvisit.Location = new Point(244, 24);
 			this._lbl_info_dm_lastvisit.Size = new Size(110, 20);
 			this._lbl_info_dm_lastvisit.Name = "lbl_info_dm_lastvisit";
-			this._lbl_info_dm_lastvisit.Text = "info_dm_lastvisit";
+			this._lbl_info_dm_lastvisit.Text = "";
 			this._lbl_info_dm_lastvisit.TabIndex = 2;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_lastvisit);
 			//
@@ -3612,7 +3612,7 @@ namespace EvviZo
 			this._lbl_info_dm_fila.Location = new Point(362, 24);
 			this._lbl_info_dm_fila.Size = new Size(110, 20);
 			this._lbl_info_dm_fila.Name = "lbl_info_dm_fila";
-			this._lbl_info_dm_fila.Text = "info_dm_fila";
+			this._lbl_info_dm_fila.Text = "";
 			this._lbl_info_dm_fila.TabIndex = 3;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_fila);
 			//
@@ -3621,7 +3621,7 @@ namespace EvviZo
 			this._lbl_info_dm_vac.Location = new Point(8, 54);
 			this._lbl_info_dm_vac.Size = new Size(110, 20);
 			this._lbl_info_dm_vac.Name = "lbl_info_dm_vac";
-			this._lbl_info_dm_vac.Text = "info_dm_vac";
+			this._lbl_info_dm_vac.Text = "";
 			this._lbl_info_dm_vac.TabIndex = 4;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_vac);
 			//
@@ -3630,7 +3630,7 @@ namespace EvviZo
 			this._lbl_info_dm_nomi.Location = new Point(126, 54);
 			this._lbl_info_dm_nomi.Size = new Size(110, 20);
 			this._lbl_info_dm_nomi.Name = "lbl_info_dm_nomi";
-			this._lbl_info_dm_nomi.Text = "info_dm_nomi";
+			this._lbl_info_dm_nomi.Text = "";
 			this._lbl_info_dm_nomi.TabIndex = 5;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_nomi);
 			//
@@ -3639,7 +3639,7 @@ namespace EvviZo
 			this._lbl_info_dm_kyoken.Location = new Point(244, 54);
 			this._lbl_info_dm_kyoken.Size = new Size(110, 20);
 			this._lbl_info_dm_kyoken.Name = "lbl_info_dm_kyoken";
-			this._lbl_info_dm_kyoken.Text = "info_dm_kyoken";
+			this._lbl_info_dm_kyoken.Text = "";
 			this._lbl_info_dm_kyoken.TabIndex = 6;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_kyoken);
 			//
@@ -3648,7 +3648,7 @@ namespace EvviZo
 			this._lbl_info_dm_kyokenissue.Location = new Point(362, 54);
 			this._lbl_info_dm_kyokenissue.Size = new Size(110, 20);
 			this._lbl_info_dm_kyokenissue.Name = "lbl_info_dm_kyokenissue";
-			this._lbl_info_dm_kyokenissue.Text = "info_dm_kyokenissue";
+			this._lbl_info_dm_kyokenissue.Text = "";
 			this._lbl_info_dm_kyokenissue.TabIndex = 7;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_kyokenissue);
 			//
@@ -3657,7 +3657,7 @@ namespace EvviZo
 			this._lbl_info_dm_petkind_birth.Location = new Point(8, 84);
 			this._lbl_info_dm_petkind_birth.Size = new Size(110, 20);
 			this._lbl_info_dm_petkind_birth.Name = "lbl_info_dm_petkind_birth";
-			this._lbl_info_dm_petkind_birth.Text = "info_dm_petkind_birth";
+			this._lbl_info_dm_petkind_birth.Text = "";
 			this._lbl_info_dm_petkind_birth.TabIndex = 8;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_petkind_birth);
 			//
@@ -3666,7 +3666,7 @@ namespace EvviZo
 			this._lbl_info_dm_petkind_user.Location = new Point(126, 84);
 			this._lbl_info_dm_petkind_user.Size = new Size(110, 20);
 			this._lbl_info_dm_petkind_user.Name = "lbl_info_dm_petkind_user";
-			this._lbl_info_dm_petkind_user.Text = "info_dm_petkind_user";
+			this._lbl_info_dm_petkind_user.Text = "";
 			this._lbl_info_dm_petkind_user.TabIndex = 9;
 			this._pnl_dm_btns.Controls.Add(this._lbl_info_dm_petkind_user);
 			//
@@ -3691,7 +3691,7 @@ namespace EvviZo
 			this._rbtn_printsetting_postcard.Location = new Point(8, 54);
 			this._rbtn_printsetting_postcard.Size = new Size(110, 22);
 			this._rbtn_printsetting_postcard.Name = "rbtn_printsetting_postcard";
-			this._rbtn_printsetting_postcard.Text = "printsetting_postcard";
+			this._rbtn_printsetting_postcard.Text = "はがき";
 			this._rbtn_printsetting_postcard.TabIndex = 4;
 			this._gbx_printsetting.Controls.Add(this._rbtn_printsetting_postcard);
 			//
@@ -3700,7 +3700,7 @@ namespace EvviZo
 			this._rbtn_printsetting_list.Location = new Point(126, 54);
 			this._rbtn_printsetting_list.Size = new Size(110, 22);
 			this._rbtn_printsetting_list.Name = "rbtn_printsetting_list";
-			this._rbtn_printsetting_list.Text = "printsetting_list";
+			this._rbtn_printsetting_list.Text = "リスト";
 			this._rbtn_printsetting_list.TabIndex = 5;
 			this._gbx_printsetting.Controls.Add(this._rbtn_printsetting_list);
 			//
@@ -3725,7 +3725,7 @@ namespace EvviZo
 			this._Label37.Location = new Point(244, 84);
 			this._Label37.Size = new Size(110, 20);
 			this._Label37.Name = "Label37";
-			this._Label37.Text = "Label37";
+			this._Label37.Text = "";
 			this._Label37.TabIndex = 10;
 			this._pnl_dm_btns.Controls.Add(this._Label37);
 			//
@@ -3734,7 +3734,7 @@ namespace EvviZo
 			this._Label35.Location = new Point(362, 84);
 			this._Label35.Size = new Size(110, 20);
 			this._Label35.Name = "Label35";
-			this._Label35.Text = "Label35";
+			this._Label35.Text = "";
 			this._Label35.TabIndex = 11;
 			this._pnl_dm_btns.Controls.Add(this._Label35);
 			//
@@ -3743,7 +3743,7 @@ namespace EvviZo
 			this._rbtn_printsetting_count_no_range.Location = new Point(8, 24);
 			this._rbtn_printsetting_count_no_range.Size = new Size(110, 22);
 			this._rbtn_printsetting_count_no_range.Name = "rbtn_printsetting_count_no_range";
-			this._rbtn_printsetting_count_no_range.Text = "printsetting_count_no_range";
+			this._rbtn_printsetting_count_no_range.Text = "範囲指定";
 			this._rbtn_printsetting_count_no_range.TabIndex = 0;
 			this._pnl_printsetting_count_no_range.Controls.Add(this._rbtn_printsetting_count_no_range);
 			//
@@ -3752,7 +3752,7 @@ namespace EvviZo
 			this._rbtn_printsetting_count_no_all.Location = new Point(8, 84);
 			this._rbtn_printsetting_count_no_all.Size = new Size(110, 22);
 			this._rbtn_printsetting_count_no_all.Name = "rbtn_printsetting_count_no_all";
-			this._rbtn_printsetting_count_no_all.Text = "printsetting_count_no_all";
+			this._rbtn_printsetting_count_no_all.Text = "全て";
 			this._rbtn_printsetting_count_no_all.TabIndex = 8;
 			this._gbx_printsetting.Controls.Add(this._rbtn_printsetting_count_no_all);
 			//
@@ -3761,7 +3761,7 @@ namespace EvviZo
 			this._cbx_printsetting_is_comment.Location = new Point(126, 84);
 			this._cbx_printsetting_is_comment.Size = new Size(110, 22);
 			this._cbx_printsetting_is_comment.Name = "cbx_printsetting_is_comment";
-			this._cbx_printsetting_is_comment.Text = "printsetting_is_comment";
+			this._cbx_printsetting_is_comment.Text = "コメントを印刷";
 			this._cbx_printsetting_is_comment.TabIndex = 9;
 			this._gbx_printsetting.Controls.Add(this._cbx_printsetting_is_comment);
 			//
@@ -3770,7 +3770,7 @@ namespace EvviZo
 			this._cbx_printsetting_is_date.Location = new Point(244, 84);
 			this._cbx_printsetting_is_date.Size = new Size(110, 22);
 			this._cbx_printsetting_is_date.Name = "cbx_printsetting_is_date";
-			this._cbx_printsetting_is_date.Text = "printsetting_is_date";
+			this._cbx_printsetting_is_date.Text = "日付を印刷";
 			this._cbx_printsetting_is_date.TabIndex = 10;
 			this._gbx_printsetting.Controls.Add(this._cbx_printsetting_is_date);
 			//
@@ -3779,7 +3779,7 @@ namespace EvviZo
 			this._cbx_printsetting_is_fila_medic.Location = new Point(362, 84);
 			this._cbx_printsetting_is_fila_medic.Size = new Size(110, 22);
 			this._cbx_printsetting_is_fila_medic.Name = "cbx_printsetting_is_fila_medic";
-			this._cbx_printsetting_is_fila_medic.Text = "printsetting_is_fila_medic";
+			this._cbx_printsetting_is_fila_medic.Text = "フィラリア薬品を印刷";
 			this._cbx_printsetting_is_fila_medic.TabIndex = 11;
 			this._gbx_printsetting.Controls.Add(this._cbx_printsetting_is_fila_medic);
 			//
@@ -3788,7 +3788,7 @@ namespace EvviZo
 			this._cbx_printsetting_is_petname.Location = new Point(8, 114);
 			this._cbx_printsetting_is_petname.Size = new Size(110, 22);
 			this._cbx_printsetting_is_petname.Name = "cbx_printsetting_is_petname";
-			this._cbx_printsetting_is_petname.Text = "printsetting_is_petname";
+			this._cbx_printsetting_is_petname.Text = "ペット名を印刷";
 			this._cbx_printsetting_is_petname.TabIndex = 12;
 			this._gbx_printsetting.Controls.Add(this._cbx_printsetting_is_petname);
 			//
@@ -3797,7 +3797,7 @@ namespace EvviZo
 			this._rbtn_printsetting_textsize_m.Location = new Point(8, 24);
 			this._rbtn_printsetting_textsize_m.Size = new Size(110, 22);
 			this._rbtn_printsetting_textsize_m.Name = "rbtn_printsetting_textsize_m";
-			this._rbtn_printsetting_textsize_m.Text = "printsetting_textsize_m";
+			this._rbtn_printsetting_textsize_m.Text = "中";
 			this._rbtn_printsetting_textsize_m.TabIndex = 0;
 			this._pnl_printsetting_textsize.Controls.Add(this._rbtn_printsetting_textsize_m);
 			//
@@ -3806,7 +3806,7 @@ namespace EvviZo
 			this._rbtn_printsetting_textsize_s.Location = new Point(126, 24);
 			this._rbtn_printsetting_textsize_s.Size = new Size(110, 22);
 			this._rbtn_printsetting_textsize_s.Name = "rbtn_printsetting_textsize_s";
-			this._rbtn_printsetting_textsize_s.Text = "printsetting_textsize_s";
+			this._rbtn_printsetting_textsize_s.Text = "小";
 			this._rbtn_printsetting_textsize_s.TabIndex = 1;
 			this._pnl_printsetting_textsize.Controls.Add(this._rbtn_printsetting_textsize_s);
 			//
@@ -3815,7 +3815,7 @@ namespace EvviZo
 			this._Label41.Location = new Point(8, 114);
 			this._Label41.Size = new Size(110, 20);
 			this._Label41.Name = "Label41";
-			this._Label41.Text = "Label41";
+			this._Label41.Text = "";
 			this._Label41.TabIndex = 12;
 			this._pnl_dm_btns.Controls.Add(this._Label41);
 			//
@@ -3825,7 +3825,7 @@ namespace EvviZo
 			this._gbx_vac_type.Size = new Size(480, 230);
 			this._gbx_vac_type.AutoSize = false;
 			this._gbx_vac_type.Name = "gbx_vac_type";
-			this._gbx_vac_type.Text = "vac_type";
+			this._gbx_vac_type.Text = "ワクチン種類";
 			this._gbx_vac_type.TabIndex = 0;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_vac_type);
 			//
@@ -3834,7 +3834,7 @@ namespace EvviZo
 			this._btn_fila_endmonth.Location = new Point(8, 24);
 			this._btn_fila_endmonth.Size = new Size(110, 28);
 			this._btn_fila_endmonth.Name = "btn_fila_endmonth";
-			this._btn_fila_endmonth.Text = "fila_endmonth";
+			this._btn_fila_endmonth.Text = "月末";
 			this._btn_fila_endmonth.TabIndex = 0;
 			this._btn_fila_endmonth.UseVisualStyleBackColor = true;
 			this._gbx_vac_type.Controls.Add(this._btn_fila_endmonth);
@@ -3844,7 +3844,7 @@ namespace EvviZo
 			this._btn_vac_endmonth.Location = new Point(126, 24);
 			this._btn_vac_endmonth.Size = new Size(110, 28);
 			this._btn_vac_endmonth.Name = "btn_vac_endmonth";
-			this._btn_vac_endmonth.Text = "vac_endmonth";
+			this._btn_vac_endmonth.Text = "月末";
 			this._btn_vac_endmonth.TabIndex = 1;
 			this._btn_vac_endmonth.UseVisualStyleBackColor = true;
 			this._gbx_vac_type.Controls.Add(this._btn_vac_endmonth);
@@ -3854,7 +3854,7 @@ namespace EvviZo
 			this._btn_nomi_endmonth.Location = new Point(244, 24);
 			this._btn_nomi_endmonth.Size = new Size(110, 28);
 			this._btn_nomi_endmonth.Name = "btn_nomi_endmonth";
-			this._btn_nomi_endmonth.Text = "nomi_endmonth";
+			this._btn_nomi_endmonth.Text = "月末";
 			this._btn_nomi_endmonth.TabIndex = 2;
 			this._btn_nomi_endmonth.UseVisualStyleBackColor = true;
 			this._gbx_vac_type.Controls.Add(this._btn_nomi_endmonth);
@@ -3864,7 +3864,7 @@ namespace EvviZo
 			this._Button1.Location = new Point(362, 24);
 			this._Button1.Size = new Size(110, 28);
 			this._Button1.Name = "Button1";
-			this._Button1.Text = "Button1";
+			this._Button1.Text = "";
 			this._Button1.TabIndex = 3;
 			this._Button1.UseVisualStyleBackColor = true;
 			this._gbx_vac_type.Controls.Add(this._Button1);
@@ -3874,7 +3874,7 @@ namespace EvviZo
 			this._Button2.Location = new Point(8, 54);
 			this._Button2.Size = new Size(110, 28);
 			this._Button2.Name = "Button2";
-			this._Button2.Text = "Button2";
+			this._Button2.Text = "";
 			this._Button2.TabIndex = 4;
 			this._Button2.UseVisualStyleBackColor = true;
 			this._gbx_vac_type.Controls.Add(this._Button2);
@@ -3885,7 +3885,7 @@ namespace EvviZo
 			this._gbx_kyoken_deputy.Size = new Size(480, 230);
 			this._gbx_kyoken_deputy.AutoSize = false;
 			this._gbx_kyoken_deputy.Name = "gbx_kyoken_deputy";
-			this._gbx_kyoken_deputy.Text = "kyoken_deputy";
+			this._gbx_kyoken_deputy.Text = "代行";
 			this._gbx_kyoken_deputy.TabIndex = 1;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_kyoken_deputy);
 			//
@@ -3895,7 +3895,7 @@ namespace EvviZo
 			this._gbx_kyokenissue_deputy.Size = new Size(480, 230);
 			this._gbx_kyokenissue_deputy.AutoSize = false;
 			this._gbx_kyokenissue_deputy.Name = "gbx_kyokenissue_deputy";
-			this._gbx_kyokenissue_deputy.Text = "kyokenissue_deputy";
+			this._gbx_kyokenissue_deputy.Text = "代行";
 			this._gbx_kyokenissue_deputy.TabIndex = 2;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_kyokenissue_deputy);
 			//
@@ -3904,7 +3904,7 @@ namespace EvviZo
 			this._btn_petkind_user_endmonth.Location = new Point(126, 24);
 			this._btn_petkind_user_endmonth.Size = new Size(110, 28);
 			this._btn_petkind_user_endmonth.Name = "btn_petkind_user_endmonth";
-			this._btn_petkind_user_endmonth.Text = "petkind_user_endmonth";
+			this._btn_petkind_user_endmonth.Text = "月末";
 			this._btn_petkind_user_endmonth.TabIndex = 1;
 			this._btn_petkind_user_endmonth.UseVisualStyleBackColor = true;
 			this._gbx_kyokenissue_deputy.Controls.Add(this._btn_petkind_user_endmonth);
@@ -3914,7 +3914,7 @@ namespace EvviZo
 			this._Button3.Location = new Point(244, 24);
 			this._Button3.Size = new Size(110, 28);
 			this._Button3.Name = "Button3";
-			this._Button3.Text = "Button3";
+			this._Button3.Text = "";
 			this._Button3.TabIndex = 2;
 			this._Button3.UseVisualStyleBackColor = true;
 			this._gbx_kyokenissue_deputy.Controls.Add(this._Button3);
@@ -3924,7 +3924,7 @@ namespace EvviZo
 			this._Label43.Location = new Point(362, 24);
 			this._Label43.Size = new Size(110, 20);
 			this._Label43.Name = "Label43";
-			this._Label43.Text = "Label43";
+			this._Label43.Text = "";
 			this._Label43.TabIndex = 3;
 			this._gbx_kyokenissue_deputy.Controls.Add(this._Label43);
 			//
@@ -3934,7 +3934,7 @@ namespace EvviZo
 			this._gbx_searchresult.Size = new Size(480, 230);
 			this._gbx_searchresult.AutoSize = false;
 			this._gbx_searchresult.Name = "gbx_searchresult";
-			this._gbx_searchresult.Text = "searchresult";
+			this._gbx_searchresult.Text = "検索結果";
 			this._gbx_searchresult.TabIndex = 3;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_searchresult);
 			//
@@ -3952,7 +3952,7 @@ namespace EvviZo
 			this._Label45.Location = new Point(8, 24);
 			this._Label45.Size = new Size(110, 20);
 			this._Label45.Name = "Label45";
-			this._Label45.Text = "Label45";
+			this._Label45.Text = "";
 			this._Label45.TabIndex = 0;
 			this._PanelEx2.Controls.Add(this._Label45);
 			//
@@ -3962,7 +3962,7 @@ namespace EvviZo
 			this._gbx_printsetting.Size = new Size(480, 230);
 			this._gbx_printsetting.AutoSize = false;
 			this._gbx_printsetting.Name = "gbx_printsetting";
-			this._gbx_printsetting.Text = "printsetting";
+			this._gbx_printsetting.Text = "印刷設定";
 			this._gbx_printsetting.TabIndex = 5;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_printsetting);
 			//
@@ -3972,7 +3972,7 @@ namespace EvviZo
 			this._gbx_petkind_breed.Size = new Size(480, 230);
 			this._gbx_petkind_breed.AutoSize = false;
 			this._gbx_petkind_breed.Name = "gbx_petkind_breed";
-			this._gbx_petkind_breed.Text = "petkind_breed";
+			this._gbx_petkind_breed.Text = "品種";
 			this._gbx_petkind_breed.TabIndex = 6;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_petkind_breed);
 			//
@@ -3990,7 +3990,7 @@ namespace EvviZo
 			this._Label33.Location = new Point(8, 24);
 			this._Label33.Size = new Size(110, 20);
 			this._Label33.Name = "Label33";
-			this._Label33.Text = "Label33";
+			this._Label33.Text = "";
 			this._Label33.TabIndex = 0;
 			this._pnl_printsetting_info_postnet.Controls.Add(this._Label33);
 			//
@@ -4008,7 +4008,7 @@ namespace EvviZo
 			this._Label18.Location = new Point(8, 24);
 			this._Label18.Size = new Size(110, 20);
 			this._Label18.Name = "Label18";
-			this._Label18.Text = "Label18";
+			this._Label18.Text = "";
 			this._Label18.TabIndex = 0;
 			this._pnl_printsetting_info_textsize.Controls.Add(this._Label18);
 			//
@@ -4017,7 +4017,7 @@ namespace EvviZo
 			this._lbl_printsetting_textsize_l.Location = new Point(244, 24);
 			this._lbl_printsetting_textsize_l.Size = new Size(110, 20);
 			this._lbl_printsetting_textsize_l.Name = "lbl_printsetting_textsize_l";
-			this._lbl_printsetting_textsize_l.Text = "printsetting_textsize_l";
+			this._lbl_printsetting_textsize_l.Text = "";
 			this._lbl_printsetting_textsize_l.TabIndex = 2;
 			this._pnl_printsetting_textsize.Controls.Add(this._lbl_printsetting_textsize_l);
 			//
@@ -4026,7 +4026,7 @@ namespace EvviZo
 			this._lbl_printsetting_textsize_m.Location = new Point(362, 24);
 			this._lbl_printsetting_textsize_m.Size = new Size(110, 20);
 			this._lbl_printsetting_textsize_m.Name = "lbl_printsetting_textsize_m";
-			this._lbl_printsetting_textsize_m.Text = "printsetting_textsize_m";
+			this._lbl_printsetting_textsize_m.Text = "";
 			this._lbl_printsetting_textsize_m.TabIndex = 3;
 			this._pnl_printsetting_textsize.Controls.Add(this._lbl_printsetting_textsize_m);
 			//
@@ -4035,7 +4035,7 @@ namespace EvviZo
 			this._rbtn_printsetting_textsize_l.Location = new Point(8, 54);
 			this._rbtn_printsetting_textsize_l.Size = new Size(110, 22);
 			this._rbtn_printsetting_textsize_l.Name = "rbtn_printsetting_textsize_l";
-			this._rbtn_printsetting_textsize_l.Text = "printsetting_textsize_l";
+			this._rbtn_printsetting_textsize_l.Text = "大";
 			this._rbtn_printsetting_textsize_l.TabIndex = 4;
 			this._pnl_printsetting_textsize.Controls.Add(this._rbtn_printsetting_textsize_l);
 			//
@@ -4052,7 +4052,7 @@ namespace EvviZo
 			this._lbl_printseting_comment_cap.Location = new Point(8, 24);
 			this._lbl_printseting_comment_cap.Size = new Size(110, 20);
 			this._lbl_printseting_comment_cap.Name = "lbl_printseting_comment_cap";
-			this._lbl_printseting_comment_cap.Text = "printseting_comment_cap";
+			this._lbl_printseting_comment_cap.Text = "コメント";
 			this._lbl_printseting_comment_cap.TabIndex = 0;
 			this._gbx_printseting_comment.Controls.Add(this._lbl_printseting_comment_cap);
 			//
@@ -4061,7 +4061,7 @@ namespace EvviZo
 			this._Label47.Location = new Point(244, 24);
 			this._Label47.Size = new Size(110, 20);
 			this._Label47.Name = "Label47";
-			this._Label47.Text = "Label47";
+			this._Label47.Text = "";
 			this._Label47.TabIndex = 2;
 			this._pnl_printsetting_info_textsize.Controls.Add(this._Label47);
 			//
@@ -4086,7 +4086,7 @@ namespace EvviZo
 			this._cbx_printsetting_is_custbarcode.Location = new Point(8, 144);
 			this._cbx_printsetting_is_custbarcode.Size = new Size(110, 22);
 			this._cbx_printsetting_is_custbarcode.Name = "cbx_printsetting_is_custbarcode";
-			this._cbx_printsetting_is_custbarcode.Text = "printsetting_is_custbarcode";
+			this._cbx_printsetting_is_custbarcode.Text = "カスタマバーコードを印刷";
 			this._cbx_printsetting_is_custbarcode.TabIndex = 16;
 			this._gbx_printsetting.Controls.Add(this._cbx_printsetting_is_custbarcode);
 			//
@@ -4095,7 +4095,7 @@ namespace EvviZo
 			this._Label49.Location = new Point(362, 24);
 			this._Label49.Size = new Size(110, 20);
 			this._Label49.Name = "Label49";
-			this._Label49.Text = "Label49";
+			this._Label49.Text = "";
 			this._Label49.TabIndex = 3;
 			this._pnl_printsetting_info_textsize.Controls.Add(this._Label49);
 			//
@@ -4105,7 +4105,7 @@ namespace EvviZo
 			this._gbx_printseting_comment.Size = new Size(480, 230);
 			this._gbx_printseting_comment.AutoSize = false;
 			this._gbx_printseting_comment.Name = "gbx_printseting_comment";
-			this._gbx_printseting_comment.Text = "printseting_comment";
+			this._gbx_printseting_comment.Text = "コメント";
 			this._gbx_printseting_comment.TabIndex = 7;
 			this._C1DockingTabPage18.Controls.Add(this._gbx_printseting_comment);
 			//
@@ -4114,7 +4114,7 @@ namespace EvviZo
 			this._btn_printsetting_load_commentfile.Location = new Point(126, 144);
 			this._btn_printsetting_load_commentfile.Size = new Size(110, 28);
 			this._btn_printsetting_load_commentfile.Name = "btn_printsetting_load_commentfile";
-			this._btn_printsetting_load_commentfile.Text = "printsetting_load_commentfile";
+			this._btn_printsetting_load_commentfile.Text = "読込";
 			this._btn_printsetting_load_commentfile.TabIndex = 17;
 			this._btn_printsetting_load_commentfile.UseVisualStyleBackColor = true;
 			this._gbx_printsetting.Controls.Add(this._btn_printsetting_load_commentfile);
@@ -4134,7 +4134,7 @@ namespace EvviZo
 			this._gbx_printsetting_output.Size = new Size(480, 230);
 			this._gbx_printsetting_output.AutoSize = false;
 			this._gbx_printsetting_output.Name = "gbx_printsetting_output";
-			this._gbx_printsetting_output.Text = "printsetting_output";
+			this._gbx_printsetting_output.Text = "出力";
 			this._gbx_printsetting_output.TabIndex = 19;
 			this._gbx_printsetting.Controls.Add(this._gbx_printsetting_output);
 			//
@@ -4152,7 +4152,7 @@ namespace EvviZo
 			this._cbx_printsetting_kyokenissue_area.Location = new Point(8, 24);
 			this._cbx_printsetting_kyokenissue_area.Size = new Size(110, 22);
 			this._cbx_printsetting_kyokenissue_area.Name = "cbx_printsetting_kyokenissue_area";
-			this._cbx_printsetting_kyokenissue_area.Text = "printsetting_kyokenissue_area";
+			this._cbx_printsetting_kyokenissue_area.Text = "地区別";
 			this._cbx_printsetting_kyokenissue_area.TabIndex = 0;
 			this._pnl_printsetting_kyokenissue_area.Controls.Add(this._cbx_printsetting_kyokenissue_area);
 			//
@@ -4161,7 +4161,7 @@ namespace EvviZo
 			this._lbl_printsetting_info_tackseal.Location = new Point(126, 174);
 			this._lbl_printsetting_info_tackseal.Size = new Size(110, 20);
 			this._lbl_printsetting_info_tackseal.Name = "lbl_printsetting_info_tackseal";
-			this._lbl_printsetting_info_tackseal.Text = "printsetting_info_tackseal";
+			this._lbl_printsetting_info_tackseal.Text = "";
 			this._lbl_printsetting_info_tackseal.TabIndex = 21;
 			this._gbx_printsetting.Controls.Add(this._lbl_printsetting_info_tackseal);
 			//
@@ -4170,7 +4170,7 @@ namespace EvviZo
 			this._Label52.Location = new Point(126, 24);
 			this._Label52.Size = new Size(110, 20);
 			this._Label52.Name = "Label52";
-			this._Label52.Text = "Label52";
+			this._Label52.Text = "";
 			this._Label52.TabIndex = 1;
 			this._pnl_printsetting_kyokenissue_area.Controls.Add(this._Label52);
 			//
@@ -4179,7 +4179,7 @@ namespace EvviZo
 			this._lbl_printsetting_comment.Location = new Point(126, 24);
 			this._lbl_printsetting_comment.Size = new Size(110, 20);
 			this._lbl_printsetting_comment.Name = "lbl_printsetting_comment";
-			this._lbl_printsetting_comment.Text = "printsetting_comment";
+			this._lbl_printsetting_comment.Text = "";
 			this._lbl_printsetting_comment.TabIndex = 1;
 			this._pnl_printsetting_comment.Controls.Add(this._lbl_printsetting_comment);
 			//
@@ -4203,14 +4203,14 @@ namespace EvviZo
 			// C1DockingTabPage19
 			//
 			this._C1DockingTabPage19.Name = "C1DockingTabPage19";
-			this._C1DockingTabPage19.Text = "C1DockingTabPage19";
+			this._C1DockingTabPage19.Text = "";
 			this._C1DockingTabPage19.AutoScroll = true;
 			this._c1tab_settings.Controls.Add(this._C1DockingTabPage19);
 			//
 			// C1DockingTabPage20
 			//
 			this._C1DockingTabPage20.Name = "C1DockingTabPage20";
-			this._C1DockingTabPage20.Text = "C1DockingTabPage20";
+			this._C1DockingTabPage20.Text = "";
 			this._C1DockingTabPage20.AutoScroll = true;
 			this._c1tab_settings.Controls.Add(this._C1DockingTabPage20);
 			//
@@ -4220,7 +4220,7 @@ namespace EvviZo
 			this._GroupBox7.Size = new Size(480, 230);
 			this._GroupBox7.AutoSize = false;
 			this._GroupBox7.Name = "GroupBox7";
-			this._GroupBox7.Text = "GroupBox7";
+			this._GroupBox7.Text = "ファイル出力";
 			this._GroupBox7.TabIndex = 0;
 			this._C1DockingTabPage20.Controls.Add(this._GroupBox7);
 			//
@@ -4229,7 +4229,7 @@ namespace EvviZo
 			this._rbtn_fileoutput_xls.Location = new Point(8, 24);
 			this._rbtn_fileoutput_xls.Size = new Size(110, 22);
 			this._rbtn_fileoutput_xls.Name = "rbtn_fileoutput_xls";
-			this._rbtn_fileoutput_xls.Text = "fileoutput_xls";
+			this._rbtn_fileoutput_xls.Text = "Excel";
 			this._rbtn_fileoutput_xls.TabIndex = 0;
 			this._GroupBox7.Controls.Add(this._rbtn_fileoutput_xls);
 			//
@@ -4238,7 +4238,7 @@ namespace EvviZo
 			this._rbtn_fileoutput_csv.Location = new Point(126, 24);
 			this._rbtn_fileoutput_csv.Size = new Size(110, 22);
 			this._rbtn_fileoutput_csv.Name = "rbtn_fileoutput_csv";
-			this._rbtn_fileoutput_csv.Text = "fileoutput_csv";
+			this._rbtn_fileoutput_csv.Text = "CSV";
 			this._rbtn_fileoutput_csv.TabIndex = 1;
 			this._GroupBox7.Controls.Add(this._rbtn_fileoutput_csv);
 			//
@@ -4247,7 +4247,7 @@ namespace EvviZo
 			this._cbx_is_disp_titleline.Location = new Point(244, 24);
 			this._cbx_is_disp_titleline.Size = new Size(110, 22);
 			this._cbx_is_disp_titleline.Name = "cbx_is_disp_titleline";
-			this._cbx_is_disp_titleline.Text = "is_disp_titleline";
+			this._cbx_is_disp_titleline.Text = "見出し行を出力";
 			this._cbx_is_disp_titleline.TabIndex = 2;
 			this._GroupBox7.Controls.Add(this._cbx_is_disp_titleline);
 			//
@@ -4256,7 +4256,7 @@ namespace EvviZo
 			this._rbtn_printsetting_fileoutput.Location = new Point(8, 24);
 			this._rbtn_printsetting_fileoutput.Size = new Size(110, 22);
 			this._rbtn_printsetting_fileoutput.Name = "rbtn_printsetting_fileoutput";
-			this._rbtn_printsetting_fileoutput.Text = "printsetting_fileoutput";
+			this._rbtn_printsetting_fileoutput.Text = "ファイル出力";
 			this._rbtn_printsetting_fileoutput.TabIndex = 0;
 			this._pnl_printsetting_fileoutput.Controls.Add(this._rbtn_printsetting_fileoutput);
 			//
@@ -4282,7 +4282,7 @@ namespace EvviZo
 			this._cbx_dm_email.Location = new Point(244, 24);
 			this._cbx_dm_email.Size = new Size(110, 22);
 			this._cbx_dm_email.Name = "cbx_dm_email";
-			this._cbx_dm_email.Text = "dm_email";
+			this._cbx_dm_email.Text = "メール";
 			this._cbx_dm_email.TabIndex = 2;
 			this._gbx_dm_email.Controls.Add(this._cbx_dm_email);
 			//
@@ -4318,7 +4318,7 @@ namespace EvviZo
 			this._Label42.Location = new Point(244, 24);
 			this._Label42.Size = new Size(110, 20);
 			this._Label42.Name = "Label42";
-			this._Label42.Text = "Label42";
+			this._Label42.Text = "";
 			this._Label42.TabIndex = 2;
 			this._pnl_printsetting_comment.Controls.Add(this._Label42);
 			//
@@ -4327,7 +4327,7 @@ namespace EvviZo
 			this._rbtn_printsetting_kyokenissue.Location = new Point(126, 204);
 			this._rbtn_printsetting_kyokenissue.Size = new Size(110, 22);
 			this._rbtn_printsetting_kyokenissue.Name = "rbtn_printsetting_kyokenissue";
-			this._rbtn_printsetting_kyokenissue.Text = "printsetting_kyokenissue";
+			this._rbtn_printsetting_kyokenissue.Text = "狂犬病交付一覧";
 			this._rbtn_printsetting_kyokenissue.TabIndex = 25;
 			this._gbx_printsetting.Controls.Add(this._rbtn_printsetting_kyokenissue);
 			//
@@ -4336,7 +4336,7 @@ namespace EvviZo
 			this._lbl_dm_normal_searched.Location = new Point(362, 24);
 			this._lbl_dm_normal_searched.Size = new Size(110, 20);
 			this._lbl_dm_normal_searched.Name = "lbl_dm_normal_searched";
-			this._lbl_dm_normal_searched.Text = "dm_normal_searched";
+			this._lbl_dm_normal_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_normal_searched.TabIndex = 3;
 			this._pnl_dm_normal.Controls.Add(this._lbl_dm_normal_searched);
 			//
@@ -4345,7 +4345,7 @@ namespace EvviZo
 			this._lbl_dm_normal_new.Location = new Point(8, 54);
 			this._lbl_dm_normal_new.Size = new Size(110, 20);
 			this._lbl_dm_normal_new.Name = "lbl_dm_normal_new";
-			this._lbl_dm_normal_new.Text = "dm_normal_new";
+			this._lbl_dm_normal_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_normal_new.TabIndex = 4;
 			this._pnl_dm_normal.Controls.Add(this._lbl_dm_normal_new);
 			//
@@ -4354,7 +4354,7 @@ namespace EvviZo
 			this._lbl_dm_kind_searched.Location = new Point(362, 24);
 			this._lbl_dm_kind_searched.Size = new Size(110, 20);
 			this._lbl_dm_kind_searched.Name = "lbl_dm_kind_searched";
-			this._lbl_dm_kind_searched.Text = "dm_kind_searched";
+			this._lbl_dm_kind_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_kind_searched.TabIndex = 3;
 			this._pnl_dm_kind.Controls.Add(this._lbl_dm_kind_searched);
 			//
@@ -4363,7 +4363,7 @@ namespace EvviZo
 			this._lbl_dm_kind_new.Location = new Point(8, 54);
 			this._lbl_dm_kind_new.Size = new Size(110, 20);
 			this._lbl_dm_kind_new.Name = "lbl_dm_kind_new";
-			this._lbl_dm_kind_new.Text = "dm_kind_new";
+			this._lbl_dm_kind_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_kind_new.TabIndex = 4;
 			this._pnl_dm_kind.Controls.Add(this._lbl_dm_kind_new);
 			//
@@ -4372,7 +4372,7 @@ namespace EvviZo
 			this._lbl_dm_user5.Location = new Point(126, 24);
 			this._lbl_dm_user5.Size = new Size(110, 20);
 			this._lbl_dm_user5.Name = "lbl_dm_user5";
-			this._lbl_dm_user5.Text = "dm_user5";
+			this._lbl_dm_user5.Text = "";
 			this._lbl_dm_user5.TabIndex = 1;
 			this._pnl_dm_user5.Controls.Add(this._lbl_dm_user5);
 			//
@@ -4381,7 +4381,7 @@ namespace EvviZo
 			this._lbl_dm_user4.Location = new Point(126, 24);
 			this._lbl_dm_user4.Size = new Size(110, 20);
 			this._lbl_dm_user4.Name = "lbl_dm_user4";
-			this._lbl_dm_user4.Text = "dm_user4";
+			this._lbl_dm_user4.Text = "";
 			this._lbl_dm_user4.TabIndex = 1;
 			this._pnl_dm_user4.Controls.Add(this._lbl_dm_user4);
 			//
@@ -4390,7 +4390,7 @@ namespace EvviZo
 			this._lbl_dm_user3.Location = new Point(126, 24);
 			this._lbl_dm_user3.Size = new Size(110, 20);
 			this._lbl_dm_user3.Name = "lbl_dm_user3";
-			this._lbl_dm_user3.Text = "dm_user3";
+			this._lbl_dm_user3.Text = "";
 			this._lbl_dm_user3.TabIndex = 1;
 			this._pnl_dm_user3.Controls.Add(this._lbl_dm_user3);
 			//
@@ -4399,7 +4399,7 @@ namespace EvviZo
 			this._lbl_dm_user2.Location = new Point(126, 24);
 			this._lbl_dm_user2.Size = new Size(110, 20);
 			this._lbl_dm_user2.Name = "lbl_dm_user2";
-			this._lbl_dm_user2.Text = "dm_user2";
+			this._lbl_dm_user2.Text = "";
 			this._lbl_dm_user2.TabIndex = 1;
 			this._pnl_dm_user2.Controls.Add(this._lbl_dm_user2);
 			//
@@ -4408,7 +4408,7 @@ namespace EvviZo
 			this._lbl_dm_user1.Location = new Point(126, 24);
 			this._lbl_dm_user1.Size = new Size(110, 20);
 			this._lbl_dm_user1.Name = "lbl_dm_user1";
-			this._lbl_dm_user1.Text = "dm_user1";
+			this._lbl_dm_user1.Text = "";
 			this._lbl_dm_user1.TabIndex = 1;
 			this._pnl_dm_user1.Controls.Add(this._lbl_dm_user1);
 			//
@@ -4417,7 +4417,7 @@ namespace EvviZo
 			this._lbl_dm_unpaid.Location = new Point(362, 24);
 			this._lbl_dm_unpaid.Size = new Size(110, 20);
 			this._lbl_dm_unpaid.Name = "lbl_dm_unpaid";
-			this._lbl_dm_unpaid.Text = "dm_unpaid";
+			this._lbl_dm_unpaid.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_unpaid.TabIndex = 3;
 			this._pnl_printsetting_comment.Controls.Add(this._lbl_dm_unpaid);
 			//
@@ -4426,7 +4426,7 @@ namespace EvviZo
 			this._lbl_list_kana_searched.Location = new Point(8, 54);
 			this._lbl_list_kana_searched.Size = new Size(110, 20);
 			this._lbl_list_kana_searched.Name = "lbl_list_kana_searched";
-			this._lbl_list_kana_searched.Text = "list_kana_searched";
+			this._lbl_list_kana_searched.Text = "前回の検索結果を表示します";
 			this._lbl_list_kana_searched.TabIndex = 4;
 			this._pnl_printsetting_comment.Controls.Add(this._lbl_list_kana_searched);
 			//
@@ -4435,7 +4435,7 @@ namespace EvviZo
 			this._lbl_list_kana_new.Location = new Point(126, 54);
 			this._lbl_list_kana_new.Size = new Size(110, 20);
 			this._lbl_list_kana_new.Name = "lbl_list_kana_new";
-			this._lbl_list_kana_new.Text = "list_kana_new";
+			this._lbl_list_kana_new.Text = "条件を指定して新規に検索します";
 			this._lbl_list_kana_new.TabIndex = 5;
 			this._pnl_printsetting_comment.Controls.Add(this._lbl_list_kana_new);
 			//
@@ -4444,7 +4444,7 @@ namespace EvviZo
 			this._lbl_list_cust_no_searched.Location = new Point(244, 54);
 			this._lbl_list_cust_no_searched.Size = new Size(110, 20);
 			this._lbl_list_cust_no_searched.Name = "lbl_list_cust_no_searched";
-			this._lbl_list_cust_no_searched.Text = "list_cust_no_searched";
+			this._lbl_list_cust_no_searched.Text = "前回の検索結果を表示します";
 			this._lbl_list_cust_no_searched.TabIndex = 6;
 			this._pnl_printsetting_comment.Controls.Add(this._lbl_list_cust_no_searched);
 			//
@@ -4453,7 +4453,7 @@ namespace EvviZo
 			this._lbl_list_cust_no_new.Location = new Point(362, 54);
 			this._lbl_list_cust_no_new.Size = new Size(110, 20);
 			this._lbl_list_cust_no_new.Name = "lbl_list_cust_no_new";
-			this._lbl_list_cust_no_new.Text = "list_cust_no_new";
+			this._lbl_list_cust_no_new.Text = "条件を指定して新規に検索します";
 			this._lbl_list_cust_no_new.TabIndex = 7;
 			this._pnl_printsetting_comment.Controls.Add(this._lbl_list_cust_no_new);
 			//
@@ -4462,7 +4462,7 @@ namespace EvviZo
 			this._lbl_printsetting_warn.Location = new Point(8, 24);
 			this._lbl_printsetting_warn.Size = new Size(110, 20);
 			this._lbl_printsetting_warn.Name = "lbl_printsetting_warn";
-			this._lbl_printsetting_warn.Text = "printsetting_warn";
+			this._lbl_printsetting_warn.Text = "";
 			this._lbl_printsetting_warn.TabIndex = 0;
 			this._pnl_printsetting_warn.Controls.Add(this._lbl_printsetting_warn);
 			//
@@ -4480,7 +4480,7 @@ namespace EvviZo
 			this._Label39.Location = new Point(126, 24);
 			this._Label39.Size = new Size(110, 20);
 			this._Label39.Name = "Label39";
-			this._Label39.Text = "Label39";
+			this._Label39.Text = "";
 			this._Label39.TabIndex = 1;
 			this._pnl_printsetting_warn.Controls.Add(this._Label39);
 			//
@@ -4498,7 +4498,7 @@ namespace EvviZo
 			this._rbtn_printsetting_tackseal.Location = new Point(126, 24);
 			this._rbtn_printsetting_tackseal.Size = new Size(110, 22);
 			this._rbtn_printsetting_tackseal.Name = "rbtn_printsetting_tackseal";
-			this._rbtn_printsetting_tackseal.Text = "printsetting_tackseal";
+			this._rbtn_printsetting_tackseal.Text = "タックシール";
 			this._rbtn_printsetting_tackseal.TabIndex = 1;
 			this._pnl_printsetting_tackseal.Controls.Add(this._rbtn_printsetting_tackseal);
 			//
@@ -4525,7 +4525,7 @@ namespace EvviZo
 			this._cbx_printsetting_is_usedtackseal.Location = new Point(126, 234);
 			this._cbx_printsetting_is_usedtackseal.Size = new Size(110, 22);
 			this._cbx_printsetting_is_usedtackseal.Name = "cbx_printsetting_is_usedtackseal";
-			this._cbx_printsetting_is_usedtackseal.Text = "printsetting_is_usedtackseal";
+			this._cbx_printsetting_is_usedtackseal.Text = "使用済みのシートを使う";
 			this._cbx_printsetting_is_usedtackseal.TabIndex = 29;
 			this._gbx_printsetting.Controls.Add(this._cbx_printsetting_is_usedtackseal);
 			//
@@ -4543,7 +4543,7 @@ namespace EvviZo
 			this._Label44.Location = new Point(8, 24);
 			this._Label44.Size = new Size(110, 20);
 			this._Label44.Name = "Label44";
-			this._Label44.Text = "Label44";
+			this._Label44.Text = "";
 			this._Label44.TabIndex = 0;
 			this._pnl_printsetting_usedtackseal_num.Controls.Add(this._Label44);
 			//
@@ -4568,7 +4568,7 @@ namespace EvviZo
 			this._Label48.Location = new Point(362, 24);
 			this._Label48.Size = new Size(110, 20);
 			this._Label48.Name = "Label48";
-			this._Label48.Text = "Label48";
+			this._Label48.Text = "枚";
 			this._Label48.TabIndex = 3;
 			this._pnl_printsetting_usedtackseal_num.Controls.Add(this._Label48);
 			//
@@ -4613,7 +4613,7 @@ namespace EvviZo
 			this._lbl_printsetting_usedtackseal_num.Location = new Point(8, 54);
 			this._lbl_printsetting_usedtackseal_num.Size = new Size(110, 20);
 			this._lbl_printsetting_usedtackseal_num.Name = "lbl_printsetting_usedtackseal_num";
-			this._lbl_printsetting_usedtackseal_num.Text = "printsetting_usedtackseal_num";
+			this._lbl_printsetting_usedtackseal_num.Text = "使用済み枚数";
 			this._lbl_printsetting_usedtackseal_num.TabIndex = 4;
 			this._pnl_printsetting_usedtackseal_num.Controls.Add(this._lbl_printsetting_usedtackseal_num);
 			//
@@ -4640,14 +4640,14 @@ namespace EvviZo
 			this._lbl_fileoutput_xls_warning.Location = new Point(8, 24);
 			this._lbl_fileoutput_xls_warning.Size = new Size(110, 20);
 			this._lbl_fileoutput_xls_warning.Name = "lbl_fileoutput_xls_warning";
-			this._lbl_fileoutput_xls_warning.Text = "fileoutput_xls_warning";
+			this._lbl_fileoutput_xls_warning.Text = "";
 			this._lbl_fileoutput_xls_warning.TabIndex = 0;
 			this._pnl_printsetting_list_kyissue.Controls.Add(this._lbl_fileoutput_xls_warning);
 			//
 			// C1DockingTabPage21
 			//
 			this._C1DockingTabPage21.Name = "C1DockingTabPage21";
-			this._C1DockingTabPage21.Text = "C1DockingTabPage21";
+			this._C1DockingTabPage21.Text = "";
 			this._C1DockingTabPage21.AutoScroll = true;
 			this._c1tab_settings.Controls.Add(this._C1DockingTabPage21);
 			//
@@ -4657,7 +4657,7 @@ namespace EvviZo
 			this._GroupBox1.Size = new Size(480, 230);
 			this._GroupBox1.AutoSize = false;
 			this._GroupBox1.Name = "GroupBox1";
-			this._GroupBox1.Text = "GroupBox1";
+			this._GroupBox1.Text = "未収金";
 			this._GroupBox1.TabIndex = 0;
 			this._C1DockingTabPage21.Controls.Add(this._GroupBox1);
 			//
@@ -4666,7 +4666,7 @@ namespace EvviZo
 			this._cbx_unpaid_contain_exclude_del.Location = new Point(8, 24);
 			this._cbx_unpaid_contain_exclude_del.Size = new Size(110, 22);
 			this._cbx_unpaid_contain_exclude_del.Name = "cbx_unpaid_contain_exclude_del";
-			this._cbx_unpaid_contain_exclude_del.Text = "unpaid_contain_exclude_del";
+			this._cbx_unpaid_contain_exclude_del.Text = "除外・削除を含む";
 			this._cbx_unpaid_contain_exclude_del.TabIndex = 0;
 			this._GroupBox1.Controls.Add(this._cbx_unpaid_contain_exclude_del);
 			//
@@ -4675,7 +4675,7 @@ namespace EvviZo
 			this._cbx_unpaid_printdate.Location = new Point(126, 24);
 			this._cbx_unpaid_printdate.Size = new Size(110, 22);
 			this._cbx_unpaid_printdate.Name = "cbx_unpaid_printdate";
-			this._cbx_unpaid_printdate.Text = "unpaid_printdate";
+			this._cbx_unpaid_printdate.Text = "日付を印刷";
 			this._cbx_unpaid_printdate.TabIndex = 1;
 			this._GroupBox1.Controls.Add(this._cbx_unpaid_printdate);
 			//
@@ -4684,7 +4684,7 @@ namespace EvviZo
 			this._lbl_dm_fila_new.Location = new Point(362, 24);
 			this._lbl_dm_fila_new.Size = new Size(110, 20);
 			this._lbl_dm_fila_new.Name = "lbl_dm_fila_new";
-			this._lbl_dm_fila_new.Text = "dm_fila_new";
+			this._lbl_dm_fila_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_fila_new.TabIndex = 3;
 			this._pnl_dm_fila.Controls.Add(this._lbl_dm_fila_new);
 			//
@@ -4693,7 +4693,7 @@ namespace EvviZo
 			this._lbl_dm_fila_searched.Location = new Point(8, 54);
 			this._lbl_dm_fila_searched.Size = new Size(110, 20);
 			this._lbl_dm_fila_searched.Name = "lbl_dm_fila_searched";
-			this._lbl_dm_fila_searched.Text = "dm_fila_searched";
+			this._lbl_dm_fila_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_fila_searched.TabIndex = 4;
 			this._pnl_dm_fila.Controls.Add(this._lbl_dm_fila_searched);
 			//
@@ -4702,7 +4702,7 @@ namespace EvviZo
 			this._lbl_dm_nomi_searched.Location = new Point(362, 24);
 			this._lbl_dm_nomi_searched.Size = new Size(110, 20);
 			this._lbl_dm_nomi_searched.Name = "lbl_dm_nomi_searched";
-			this._lbl_dm_nomi_searched.Text = "dm_nomi_searched";
+			this._lbl_dm_nomi_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_nomi_searched.TabIndex = 3;
 			this._pnl_dm_nomi.Controls.Add(this._lbl_dm_nomi_searched);
 			//
@@ -4711,7 +4711,7 @@ namespace EvviZo
 			this._lbl_dm_nomi_new.Location = new Point(8, 54);
 			this._lbl_dm_nomi_new.Size = new Size(110, 20);
 			this._lbl_dm_nomi_new.Name = "lbl_dm_nomi_new";
-			this._lbl_dm_nomi_new.Text = "dm_nomi_new";
+			this._lbl_dm_nomi_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_nomi_new.TabIndex = 4;
 			this._pnl_dm_nomi.Controls.Add(this._lbl_dm_nomi_new);
 			//
@@ -4720,7 +4720,7 @@ namespace EvviZo
 			this._lbl_dm_vac_searched.Location = new Point(362, 24);
 			this._lbl_dm_vac_searched.Size = new Size(110, 20);
 			this._lbl_dm_vac_searched.Name = "lbl_dm_vac_searched";
-			this._lbl_dm_vac_searched.Text = "dm_vac_searched";
+			this._lbl_dm_vac_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_vac_searched.TabIndex = 3;
 			this._pnl_dm_vac.Controls.Add(this._lbl_dm_vac_searched);
 			//
@@ -4729,7 +4729,7 @@ namespace EvviZo
 			this._lbl_dm_vac_new.Location = new Point(8, 54);
 			this._lbl_dm_vac_new.Size = new Size(110, 20);
 			this._lbl_dm_vac_new.Name = "lbl_dm_vac_new";
-			this._lbl_dm_vac_new.Text = "dm_vac_new";
+			this._lbl_dm_vac_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_vac_new.TabIndex = 4;
 			this._pnl_dm_vac.Controls.Add(this._lbl_dm_vac_new);
 			//
@@ -4738,7 +4738,7 @@ namespace EvviZo
 			this._lbl_dm_ky_issue_searched.Location = new Point(244, 24);
 			this._lbl_dm_ky_issue_searched.Size = new Size(110, 20);
 			this._lbl_dm_ky_issue_searched.Name = "lbl_dm_ky_issue_searched";
-			this._lbl_dm_ky_issue_searched.Text = "dm_ky_issue_searched";
+			this._lbl_dm_ky_issue_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_ky_issue_searched.TabIndex = 2;
 			this._pnl_dm_ky_issue.Controls.Add(this._lbl_dm_ky_issue_searched);
 			//
@@ -4747,7 +4747,7 @@ namespace EvviZo
 			this._lbl_dm_kyoken_searched.Location = new Point(8, 54);
 			this._lbl_dm_kyoken_searched.Size = new Size(110, 20);
 			this._lbl_dm_kyoken_searched.Name = "lbl_dm_kyoken_searched";
-			this._lbl_dm_kyoken_searched.Text = "dm_kyoken_searched";
+			this._lbl_dm_kyoken_searched.Text = "前回の検索結果を表示します";
 			this._lbl_dm_kyoken_searched.TabIndex = 4;
 			this._pnl_dm_kyoken.Controls.Add(this._lbl_dm_kyoken_searched);
 			//
@@ -4756,7 +4756,7 @@ namespace EvviZo
 			this._lbl_dm_ky_issue_new.Location = new Point(362, 24);
 			this._lbl_dm_ky_issue_new.Size = new Size(110, 20);
 			this._lbl_dm_ky_issue_new.Name = "lbl_dm_ky_issue_new";
-			this._lbl_dm_ky_issue_new.Text = "dm_ky_issue_new";
+			this._lbl_dm_ky_issue_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_ky_issue_new.TabIndex = 3;
 			this._pnl_dm_ky_issue.Controls.Add(this._lbl_dm_ky_issue_new);
 			//
@@ -4765,7 +4765,7 @@ namespace EvviZo
 			this._lbl_dm_kyoken_new.Location = new Point(126, 54);
 			this._lbl_dm_kyoken_new.Size = new Size(110, 20);
 			this._lbl_dm_kyoken_new.Name = "lbl_dm_kyoken_new";
-			this._lbl_dm_kyoken_new.Text = "dm_kyoken_new";
+			this._lbl_dm_kyoken_new.Text = "条件を指定して新規に検索します";
 			this._lbl_dm_kyoken_new.TabIndex = 5;
 			this._pnl_dm_kyoken.Controls.Add(this._lbl_dm_kyoken_new);
 			//
@@ -4774,7 +4774,7 @@ namespace EvviZo
 			this._lbl_msg_A_one.Location = new Point(244, 24);
 			this._lbl_msg_A_one.Size = new Size(110, 20);
 			this._lbl_msg_A_one.Name = "lbl_msg_A_one";
-			this._lbl_msg_A_one.Text = "msg_A_one";
+			this._lbl_msg_A_one.Text = "";
 			this._lbl_msg_A_one.TabIndex = 2;
 			this._GroupBox1.Controls.Add(this._lbl_msg_A_one);
 			//
@@ -4792,7 +4792,7 @@ namespace EvviZo
 			this._btn_pickup.Location = new Point(8, 24);
 			this._btn_pickup.Size = new Size(110, 28);
 			this._btn_pickup.Name = "btn_pickup";
-			this._btn_pickup.Text = "pickup";
+			this._btn_pickup.Text = "ピックアップ";
 			this._btn_pickup.TabIndex = 0;
 			this._btn_pickup.UseVisualStyleBackColor = true;
 			this._pnl_pickup.Controls.Add(this._btn_pickup);
@@ -4802,7 +4802,7 @@ namespace EvviZo
 			this._Label50.Location = new Point(126, 24);
 			this._Label50.Size = new Size(110, 20);
 			this._Label50.Name = "Label50";
-			this._Label50.Text = "Label50";
+			this._Label50.Text = "";
 			this._Label50.TabIndex = 1;
 			this._pnl_pickup.Controls.Add(this._Label50);
 			//
@@ -4820,7 +4820,7 @@ namespace EvviZo
 			this._btn_fileimport.Location = new Point(8, 24);
 			this._btn_fileimport.Size = new Size(110, 28);
 			this._btn_fileimport.Name = "btn_fileimport";
-			this._btn_fileimport.Text = "fileimport";
+			this._btn_fileimport.Text = "ファイル取込";
 			this._btn_fileimport.TabIndex = 0;
 			this._btn_fileimport.UseVisualStyleBackColor = true;
 			this._pnl_fileimport.Controls.Add(this._btn_fileimport);
@@ -4830,7 +4830,7 @@ namespace EvviZo
 			this._Label46.Location = new Point(126, 24);
 			this._Label46.Size = new Size(110, 20);
 			this._Label46.Name = "Label46";
-			this._Label46.Text = "Label46";
+			this._Label46.Text = "";
 			this._Label46.TabIndex = 1;
 			this._pnl_fileimport.Controls.Add(this._Label46);
 			//
@@ -4857,7 +4857,7 @@ namespace EvviZo
 			this._lbl_dm_user1_comment.Location = new Point(244, 24);
 			this._lbl_dm_user1_comment.Size = new Size(110, 20);
 			this._lbl_dm_user1_comment.Name = "lbl_dm_user1_comment";
-			this._lbl_dm_user1_comment.Text = "dm_user1_comment";
+			this._lbl_dm_user1_comment.Text = "コメント";
 			this._lbl_dm_user1_comment.TabIndex = 2;
 			this._pnl_dm_user1.Controls.Add(this._lbl_dm_user1_comment);
 			//
@@ -4866,7 +4866,7 @@ namespace EvviZo
 			this._lbl_dm_user1_title.Location = new Point(362, 24);
 			this._lbl_dm_user1_title.Size = new Size(110, 20);
 			this._lbl_dm_user1_title.Name = "lbl_dm_user1_title";
-			this._lbl_dm_user1_title.Text = "dm_user1_title";
+			this._lbl_dm_user1_title.Text = "タイトル";
 			this._lbl_dm_user1_title.TabIndex = 3;
 			this._pnl_dm_user1.Controls.Add(this._lbl_dm_user1_title);
 			//
@@ -4876,7 +4876,7 @@ namespace EvviZo
 			this._gbx_fileimport_pickup_setting.Size = new Size(480, 230);
 			this._gbx_fileimport_pickup_setting.AutoSize = false;
 			this._gbx_fileimport_pickup_setting.Name = "gbx_fileimport_pickup_setting";
-			this._gbx_fileimport_pickup_setting.Text = "fileimport_pickup_setting";
+			this._gbx_fileimport_pickup_setting.Text = "取込・ピックアップ設定";
 			this._gbx_fileimport_pickup_setting.TabIndex = 2;
 			this._pnl_fileimport.Controls.Add(this._gbx_fileimport_pickup_setting);
 			//
@@ -4886,7 +4886,7 @@ namespace EvviZo
 			this._GroupBox5.Size = new Size(480, 230);
 			this._GroupBox5.AutoSize = false;
 			this._GroupBox5.Name = "GroupBox5";
-			this._GroupBox5.Text = "GroupBox5";
+			this._GroupBox5.Text = "重複";
 			this._GroupBox5.TabIndex = 1;
 			this._C1DockingTabPage21.Controls.Add(this._GroupBox5);
 			//
@@ -4895,7 +4895,7 @@ namespace EvviZo
 			this._rbtn_pickup_distinct.Location = new Point(244, 24);
 			this._rbtn_pickup_distinct.Size = new Size(110, 22);
 			this._rbtn_pickup_distinct.Name = "rbtn_pickup_distinct";
-			this._rbtn_pickup_distinct.Text = "pickup_distinct";
+			this._rbtn_pickup_distinct.Text = "重複なし";
 			this._rbtn_pickup_distinct.TabIndex = 2;
 			this._pnl_pickup.Controls.Add(this._rbtn_pickup_distinct);
 			//
@@ -4904,7 +4904,7 @@ namespace EvviZo
 			this._rbtn_pickup_overlap.Location = new Point(362, 24);
 			this._rbtn_pickup_overlap.Size = new Size(110, 22);
 			this._rbtn_pickup_overlap.Name = "rbtn_pickup_overlap";
-			this._rbtn_pickup_overlap.Text = "pickup_overlap";
+			this._rbtn_pickup_overlap.Text = "重複あり";
 			this._rbtn_pickup_overlap.TabIndex = 3;
 			this._pnl_pickup.Controls.Add(this._rbtn_pickup_overlap);
 			//
@@ -4914,7 +4914,7 @@ namespace EvviZo
 			this._GroupBox4.Size = new Size(480, 230);
 			this._GroupBox4.AutoSize = false;
 			this._GroupBox4.Name = "GroupBox4";
-			this._GroupBox4.Text = "GroupBox4";
+			this._GroupBox4.Text = "ピックアップ対象";
 			this._GroupBox4.TabIndex = 2;
 			this._C1DockingTabPage21.Controls.Add(this._GroupBox4);
 			//
@@ -4923,7 +4923,7 @@ namespace EvviZo
 			this._cbx_pickup_kyoken.Location = new Point(8, 54);
 			this._cbx_pickup_kyoken.Size = new Size(110, 22);
 			this._cbx_pickup_kyoken.Name = "cbx_pickup_kyoken";
-			this._cbx_pickup_kyoken.Text = "pickup_kyoken";
+			this._cbx_pickup_kyoken.Text = "狂犬病";
 			this._cbx_pickup_kyoken.TabIndex = 4;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_kyoken);
 			//
@@ -4932,7 +4932,7 @@ namespace EvviZo
 			this._cbx_pickup_nomi.Location = new Point(126, 54);
 			this._cbx_pickup_nomi.Size = new Size(110, 22);
 			this._cbx_pickup_nomi.Name = "cbx_pickup_nomi";
-			this._cbx_pickup_nomi.Text = "pickup_nomi";
+			this._cbx_pickup_nomi.Text = "ノミ";
 			this._cbx_pickup_nomi.TabIndex = 5;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_nomi);
 			//
@@ -4941,7 +4941,7 @@ namespace EvviZo
 			this._cbx_pickup_vac.Location = new Point(244, 54);
 			this._cbx_pickup_vac.Size = new Size(110, 22);
 			this._cbx_pickup_vac.Name = "cbx_pickup_vac";
-			this._cbx_pickup_vac.Text = "pickup_vac";
+			this._cbx_pickup_vac.Text = "ワクチン";
 			this._cbx_pickup_vac.TabIndex = 6;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_vac);
 			//
@@ -4950,7 +4950,7 @@ namespace EvviZo
 			this._cbx_pickup_fila.Location = new Point(362, 54);
 			this._cbx_pickup_fila.Size = new Size(110, 22);
 			this._cbx_pickup_fila.Name = "cbx_pickup_fila";
-			this._cbx_pickup_fila.Text = "pickup_fila";
+			this._cbx_pickup_fila.Text = "フィラリア";
 			this._cbx_pickup_fila.TabIndex = 7;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_fila);
 			//
@@ -4960,7 +4960,7 @@ namespace EvviZo
 			this._GroupBox8.Size = new Size(480, 230);
 			this._GroupBox8.AutoSize = false;
 			this._GroupBox8.Name = "GroupBox8";
-			this._GroupBox8.Text = "GroupBox8";
+			this._GroupBox8.Text = "項目";
 			this._GroupBox8.TabIndex = 3;
 			this._C1DockingTabPage21.Controls.Add(this._GroupBox8);
 			//
@@ -4969,7 +4969,7 @@ namespace EvviZo
 			this._btn_fileimport_clear_all.Location = new Point(362, 24);
 			this._btn_fileimport_clear_all.Size = new Size(110, 28);
 			this._btn_fileimport_clear_all.Name = "btn_fileimport_clear_all";
-			this._btn_fileimport_clear_all.Text = "fileimport_clear_all";
+			this._btn_fileimport_clear_all.Text = "全削除";
 			this._btn_fileimport_clear_all.TabIndex = 3;
 			this._btn_fileimport_clear_all.UseVisualStyleBackColor = true;
 			this._pnl_fileimport.Controls.Add(this._btn_fileimport_clear_all);
@@ -4979,7 +4979,7 @@ namespace EvviZo
 			this._btn_fileimport_clear.Location = new Point(8, 54);
 			this._btn_fileimport_clear.Size = new Size(110, 28);
 			this._btn_fileimport_clear.Name = "btn_fileimport_clear";
-			this._btn_fileimport_clear.Text = "fileimport_clear";
+			this._btn_fileimport_clear.Text = "削除";
 			this._btn_fileimport_clear.TabIndex = 4;
 			this._btn_fileimport_clear.UseVisualStyleBackColor = true;
 			this._pnl_fileimport.Controls.Add(this._btn_fileimport_clear);
@@ -4989,7 +4989,7 @@ namespace EvviZo
 			this._btn_fileimport_add.Location = new Point(126, 54);
 			this._btn_fileimport_add.Size = new Size(110, 28);
 			this._btn_fileimport_add.Name = "btn_fileimport_add";
-			this._btn_fileimport_add.Text = "fileimport_add";
+			this._btn_fileimport_add.Text = "追加";
 			this._btn_fileimport_add.TabIndex = 5;
 			this._btn_fileimport_add.UseVisualStyleBackColor = true;
 			this._pnl_fileimport.Controls.Add(this._btn_fileimport_add);
@@ -4999,7 +4999,7 @@ namespace EvviZo
 			this._Label80.Location = new Point(8, 24);
 			this._Label80.Size = new Size(110, 20);
 			this._Label80.Name = "Label80";
-			this._Label80.Text = "Label80";
+			this._Label80.Text = "";
 			this._Label80.TabIndex = 0;
 			this._GroupBox8.Controls.Add(this._Label80);
 			//
@@ -5008,7 +5008,7 @@ namespace EvviZo
 			this._Label79.Location = new Point(126, 24);
 			this._Label79.Size = new Size(110, 20);
 			this._Label79.Name = "Label79";
-			this._Label79.Text = "Label79";
+			this._Label79.Text = "";
 			this._Label79.TabIndex = 1;
 			this._GroupBox8.Controls.Add(this._Label79);
 			//
@@ -5017,7 +5017,7 @@ namespace EvviZo
 			this._btn_fileimport_load_items.Location = new Point(244, 54);
 			this._btn_fileimport_load_items.Size = new Size(110, 28);
 			this._btn_fileimport_load_items.Name = "btn_fileimport_load_items";
-			this._btn_fileimport_load_items.Text = "fileimport_load_items";
+			this._btn_fileimport_load_items.Text = "項目の読込";
 			this._btn_fileimport_load_items.TabIndex = 6;
 			this._btn_fileimport_load_items.UseVisualStyleBackColor = true;
 			this._pnl_fileimport.Controls.Add(this._btn_fileimport_load_items);
@@ -5028,7 +5028,7 @@ namespace EvviZo
 			this._GroupBox2.Size = new Size(480, 230);
 			this._GroupBox2.AutoSize = false;
 			this._GroupBox2.Name = "GroupBox2";
-			this._GroupBox2.Text = "GroupBox2";
+			this._GroupBox2.Text = "ファイル形式";
 			this._GroupBox2.TabIndex = 4;
 			this._C1DockingTabPage21.Controls.Add(this._GroupBox2);
 			//
@@ -5037,7 +5037,7 @@ namespace EvviZo
 			this._rbtn_fileimport_xls.Location = new Point(362, 54);
 			this._rbtn_fileimport_xls.Size = new Size(110, 22);
 			this._rbtn_fileimport_xls.Name = "rbtn_fileimport_xls";
-			this._rbtn_fileimport_xls.Text = "fileimport_xls";
+			this._rbtn_fileimport_xls.Text = "Excel";
 			this._rbtn_fileimport_xls.TabIndex = 7;
 			this._pnl_fileimport.Controls.Add(this._rbtn_fileimport_xls);
 			//
@@ -5046,7 +5046,7 @@ namespace EvviZo
 			this._rbtn_fileimport_csv.Location = new Point(8, 84);
 			this._rbtn_fileimport_csv.Size = new Size(110, 22);
 			this._rbtn_fileimport_csv.Name = "rbtn_fileimport_csv";
-			this._rbtn_fileimport_csv.Text = "fileimport_csv";
+			this._rbtn_fileimport_csv.Text = "CSV";
 			this._rbtn_fileimport_csv.TabIndex = 8;
 			this._pnl_fileimport.Controls.Add(this._rbtn_fileimport_csv);
 			//
@@ -5061,21 +5061,21 @@ namespace EvviZo
 			// C1DockingTabPage22
 			//
 			this._C1DockingTabPage22.Name = "C1DockingTabPage22";
-			this._C1DockingTabPage22.Text = "C1DockingTabPage22";
+			this._C1DockingTabPage22.Text = "";
 			this._C1DockingTabPage22.AutoScroll = true;
 			this._c1tab_import_pickup.Controls.Add(this._C1DockingTabPage22);
 			//
 			// C1DockingTabPage23
 			//
 			this._C1DockingTabPage23.Name = "C1DockingTabPage23";
-			this._C1DockingTabPage23.Text = "C1DockingTabPage23";
+			this._C1DockingTabPage23.Text = "";
 			this._C1DockingTabPage23.AutoScroll = true;
 			this._c1tab_import_pickup.Controls.Add(this._C1DockingTabPage23);
 			//
 			// C1DockingTabPage24
 			//
 			this._C1DockingTabPage24.Name = "C1DockingTabPage24";
-			this._C1DockingTabPage24.Text = "C1DockingTabPage24";
+			this._C1DockingTabPage24.Text = "";
 			this._C1DockingTabPage24.AutoScroll = true;
 			this._c1tab_import_pickup.Controls.Add(this._C1DockingTabPage24);
 			//
@@ -5085,7 +5085,7 @@ namespace EvviZo
 			this._GroupBox9.Size = new Size(480, 230);
 			this._GroupBox9.AutoSize = false;
 			this._GroupBox9.Name = "GroupBox9";
-			this._GroupBox9.Text = "GroupBox9";
+			this._GroupBox9.Text = "登録";
 			this._GroupBox9.TabIndex = 0;
 			this._C1DockingTabPage24.Controls.Add(this._GroupBox9);
 			//
@@ -5094,7 +5094,7 @@ namespace EvviZo
 			this._Label90.Location = new Point(8, 24);
 			this._Label90.Size = new Size(110, 20);
 			this._Label90.Name = "Label90";
-			this._Label90.Text = "Label90";
+			this._Label90.Text = "";
 			this._Label90.TabIndex = 0;
 			this._GroupBox9.Controls.Add(this._Label90);
 			//
@@ -5103,7 +5103,7 @@ namespace EvviZo
 			this._lbl_regist_user5.Location = new Point(126, 24);
 			this._lbl_regist_user5.Size = new Size(110, 20);
 			this._lbl_regist_user5.Name = "lbl_regist_user5";
-			this._lbl_regist_user5.Text = "regist_user5";
+			this._lbl_regist_user5.Text = "";
 			this._lbl_regist_user5.TabIndex = 1;
 			this._GroupBox9.Controls.Add(this._lbl_regist_user5);
 			//
@@ -5112,7 +5112,7 @@ namespace EvviZo
 			this._lbl_regist_user4.Location = new Point(244, 24);
 			this._lbl_regist_user4.Size = new Size(110, 20);
 			this._lbl_regist_user4.Name = "lbl_regist_user4";
-			this._lbl_regist_user4.Text = "regist_user4";
+			this._lbl_regist_user4.Text = "";
 			this._lbl_regist_user4.TabIndex = 2;
 			this._GroupBox9.Controls.Add(this._lbl_regist_user4);
 			//
@@ -5121,7 +5121,7 @@ namespace EvviZo
 			this._lbl_regist_user3.Location = new Point(362, 24);
 			this._lbl_regist_user3.Size = new Size(110, 20);
 			this._lbl_regist_user3.Name = "lbl_regist_user3";
-			this._lbl_regist_user3.Text = "regist_user3";
+			this._lbl_regist_user3.Text = "";
 			this._lbl_regist_user3.TabIndex = 3;
 			this._GroupBox9.Controls.Add(this._lbl_regist_user3);
 			//
@@ -5130,7 +5130,7 @@ namespace EvviZo
 			this._lbl_regist_user2.Location = new Point(8, 54);
 			this._lbl_regist_user2.Size = new Size(110, 20);
 			this._lbl_regist_user2.Name = "lbl_regist_user2";
-			this._lbl_regist_user2.Text = "regist_user2";
+			this._lbl_regist_user2.Text = "";
 			this._lbl_regist_user2.TabIndex = 4;
 			this._GroupBox9.Controls.Add(this._lbl_regist_user2);
 			//
@@ -5164,7 +5164,7 @@ namespace EvviZo
 			this._Label85.Location = new Point(8, 24);
 			this._Label85.Size = new Size(110, 20);
 			this._Label85.Name = "Label85";
-			this._Label85.Text = "Label85";
+			this._Label85.Text = "";
 			this._Label85.TabIndex = 0;
 			this._Panel20.Controls.Add(this._Label85);
 			//
@@ -5173,7 +5173,7 @@ namespace EvviZo
 			this._Label87.Location = new Point(126, 24);
 			this._Label87.Size = new Size(110, 20);
 			this._Label87.Name = "Label87";
-			this._Label87.Text = "Label87";
+			this._Label87.Text = "";
 			this._Label87.TabIndex = 1;
 			this._Panel20.Controls.Add(this._Label87);
 			//
@@ -5191,7 +5191,7 @@ namespace EvviZo
 			this._Label82.Location = new Point(8, 24);
 			this._Label82.Size = new Size(110, 20);
 			this._Label82.Name = "Label82";
-			this._Label82.Text = "Label82";
+			this._Label82.Text = "";
 			this._Label82.TabIndex = 0;
 			this._Panel19.Controls.Add(this._Label82);
 			//
@@ -5200,7 +5200,7 @@ namespace EvviZo
 			this._Label86.Location = new Point(126, 24);
 			this._Label86.Size = new Size(110, 20);
 			this._Label86.Name = "Label86";
-			this._Label86.Text = "Label86";
+			this._Label86.Text = "";
 			this._Label86.TabIndex = 1;
 			this._Panel19.Controls.Add(this._Label86);
 			//
@@ -5209,7 +5209,7 @@ namespace EvviZo
 			this._rbtn_regist_user5.Location = new Point(244, 24);
 			this._rbtn_regist_user5.Size = new Size(110, 22);
 			this._rbtn_regist_user5.Name = "rbtn_regist_user5";
-			this._rbtn_regist_user5.Text = "regist_user5";
+			this._rbtn_regist_user5.Text = "ユーザー5";
 			this._rbtn_regist_user5.TabIndex = 2;
 			this._Panel19.Controls.Add(this._rbtn_regist_user5);
 			//
@@ -5218,7 +5218,7 @@ namespace EvviZo
 			this._rbtn_regist_user4.Location = new Point(362, 24);
 			this._rbtn_regist_user4.Size = new Size(110, 22);
 			this._rbtn_regist_user4.Name = "rbtn_regist_user4";
-			this._rbtn_regist_user4.Text = "regist_user4";
+			this._rbtn_regist_user4.Text = "ユーザー4";
 			this._rbtn_regist_user4.TabIndex = 3;
 			this._Panel19.Controls.Add(this._rbtn_regist_user4);
 			//
@@ -5227,7 +5227,7 @@ namespace EvviZo
 			this._rbtn_regist_user3.Location = new Point(8, 54);
 			this._rbtn_regist_user3.Size = new Size(110, 22);
 			this._rbtn_regist_user3.Name = "rbtn_regist_user3";
-			this._rbtn_regist_user3.Text = "regist_user3";
+			this._rbtn_regist_user3.Text = "ユーザー3";
 			this._rbtn_regist_user3.TabIndex = 4;
 			this._Panel19.Controls.Add(this._rbtn_regist_user3);
 			//
@@ -5236,7 +5236,7 @@ namespace EvviZo
 			this._rbtn_regist_user2.Location = new Point(126, 54);
 			this._rbtn_regist_user2.Size = new Size(110, 22);
 			this._rbtn_regist_user2.Name = "rbtn_regist_user2";
-			this._rbtn_regist_user2.Text = "regist_user2";
+			this._rbtn_regist_user2.Text = "ユーザー2";
 			this._rbtn_regist_user2.TabIndex = 5;
 			this._Panel19.Controls.Add(this._rbtn_regist_user2);
 			//
@@ -5245,7 +5245,7 @@ namespace EvviZo
 			this._rbtn_regist_user1.Location = new Point(244, 54);
 			this._rbtn_regist_user1.Size = new Size(110, 22);
 			this._rbtn_regist_user1.Name = "rbtn_regist_user1";
-			this._rbtn_regist_user1.Text = "regist_user1";
+			this._rbtn_regist_user1.Text = "ユーザー1";
 			this._rbtn_regist_user1.TabIndex = 6;
 			this._Panel19.Controls.Add(this._rbtn_regist_user1);
 			//
@@ -5263,7 +5263,7 @@ namespace EvviZo
 			this._rbtn_regist_db.Location = new Point(8, 24);
 			this._rbtn_regist_db.Size = new Size(110, 22);
 			this._rbtn_regist_db.Name = "rbtn_regist_db";
-			this._rbtn_regist_db.Text = "regist_db";
+			this._rbtn_regist_db.Text = "検索結果を登録";
 			this._rbtn_regist_db.TabIndex = 0;
 			this._pnl_regist_db.Controls.Add(this._rbtn_regist_db);
 			//
@@ -5282,7 +5282,7 @@ namespace EvviZo
 			this._GroupBox27.Size = new Size(480, 230);
 			this._GroupBox27.AutoSize = false;
 			this._GroupBox27.Name = "GroupBox27";
-			this._GroupBox27.Text = "GroupBox27";
+			this._GroupBox27.Text = "";
 			this._GroupBox27.TabIndex = 4;
 			this._C1DockingTabPage24.Controls.Add(this._GroupBox27);
 			//
@@ -5291,7 +5291,7 @@ namespace EvviZo
 			this._Label95.Location = new Point(8, 24);
 			this._Label95.Size = new Size(110, 20);
 			this._Label95.Name = "Label95";
-			this._Label95.Text = "Label95";
+			this._Label95.Text = "";
 			this._Label95.TabIndex = 0;
 			this._GroupBox27.Controls.Add(this._Label95);
 			//
@@ -5300,7 +5300,7 @@ namespace EvviZo
 			this._Label94.Location = new Point(126, 24);
 			this._Label94.Size = new Size(110, 20);
 			this._Label94.Name = "Label94";
-			this._Label94.Text = "Label94";
+			this._Label94.Text = "";
 			this._Label94.TabIndex = 1;
 			this._GroupBox27.Controls.Add(this._Label94);
 			//
@@ -5309,7 +5309,7 @@ namespace EvviZo
 			this._Label93.Location = new Point(244, 24);
 			this._Label93.Size = new Size(110, 20);
 			this._Label93.Name = "Label93";
-			this._Label93.Text = "Label93";
+			this._Label93.Text = "";
 			this._Label93.TabIndex = 2;
 			this._GroupBox27.Controls.Add(this._Label93);
 			//
@@ -5318,7 +5318,7 @@ namespace EvviZo
 			this._Label92.Location = new Point(362, 24);
 			this._Label92.Size = new Size(110, 20);
 			this._Label92.Name = "Label92";
-			this._Label92.Text = "Label92";
+			this._Label92.Text = "";
 			this._Label92.TabIndex = 3;
 			this._GroupBox27.Controls.Add(this._Label92);
 			//
@@ -5327,7 +5327,7 @@ namespace EvviZo
 			this._Label91.Location = new Point(8, 54);
 			this._Label91.Size = new Size(110, 20);
 			this._Label91.Name = "Label91";
-			this._Label91.Text = "Label91";
+			this._Label91.Text = "";
 			this._Label91.TabIndex = 4;
 			this._GroupBox27.Controls.Add(this._Label91);
 			//
@@ -5336,7 +5336,7 @@ namespace EvviZo
 			this._lbl_regist_user1.Location = new Point(126, 54);
 			this._lbl_regist_user1.Size = new Size(110, 20);
 			this._lbl_regist_user1.Name = "lbl_regist_user1";
-			this._lbl_regist_user1.Text = "regist_user1";
+			this._lbl_regist_user1.Text = "";
 			this._lbl_regist_user1.TabIndex = 5;
 			this._GroupBox27.Controls.Add(this._lbl_regist_user1);
 			//
@@ -5345,7 +5345,7 @@ namespace EvviZo
 			this._cbx_pickup_normal.Location = new Point(8, 84);
 			this._cbx_pickup_normal.Size = new Size(110, 22);
 			this._cbx_pickup_normal.Name = "cbx_pickup_normal";
-			this._cbx_pickup_normal.Text = "pickup_normal";
+			this._cbx_pickup_normal.Text = "通常";
 			this._cbx_pickup_normal.TabIndex = 8;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_normal);
 			//
@@ -5354,7 +5354,7 @@ namespace EvviZo
 			this._cbx_pickup_user5.Location = new Point(126, 84);
 			this._cbx_pickup_user5.Size = new Size(110, 22);
 			this._cbx_pickup_user5.Name = "cbx_pickup_user5";
-			this._cbx_pickup_user5.Text = "pickup_user5";
+			this._cbx_pickup_user5.Text = "ユーザー5";
 			this._cbx_pickup_user5.TabIndex = 9;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_user5);
 			//
@@ -5363,7 +5363,7 @@ namespace EvviZo
 			this._cbx_pickup_petkind.Location = new Point(244, 84);
 			this._cbx_pickup_petkind.Size = new Size(110, 22);
 			this._cbx_pickup_petkind.Name = "cbx_pickup_petkind";
-			this._cbx_pickup_petkind.Text = "pickup_petkind";
+			this._cbx_pickup_petkind.Text = "動物種別";
 			this._cbx_pickup_petkind.TabIndex = 10;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_petkind);
 			//
@@ -5372,7 +5372,7 @@ namespace EvviZo
 			this._cbx_pickup_user4.Location = new Point(362, 84);
 			this._cbx_pickup_user4.Size = new Size(110, 22);
 			this._cbx_pickup_user4.Name = "cbx_pickup_user4";
-			this._cbx_pickup_user4.Text = "pickup_user4";
+			this._cbx_pickup_user4.Text = "ユーザー4";
 			this._cbx_pickup_user4.TabIndex = 11;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_user4);
 			//
@@ -5381,7 +5381,7 @@ namespace EvviZo
 			this._cbx_pickup_user3.Location = new Point(8, 114);
 			this._cbx_pickup_user3.Size = new Size(110, 22);
 			this._cbx_pickup_user3.Name = "cbx_pickup_user3";
-			this._cbx_pickup_user3.Text = "pickup_user3";
+			this._cbx_pickup_user3.Text = "ユーザー3";
 			this._cbx_pickup_user3.TabIndex = 12;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_user3);
 			//
@@ -5390,7 +5390,7 @@ namespace EvviZo
 			this._cbx_pickup_user2.Location = new Point(126, 114);
 			this._cbx_pickup_user2.Size = new Size(110, 22);
 			this._cbx_pickup_user2.Name = "cbx_pickup_user2";
-			this._cbx_pickup_user2.Text = "pickup_user2";
+			this._cbx_pickup_user2.Text = "ユーザー2";
 			this._cbx_pickup_user2.TabIndex = 13;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_user2);
 			//
@@ -5399,7 +5399,7 @@ namespace EvviZo
 			this._cbx_pickup_user1.Location = new Point(244, 114);
 			this._cbx_pickup_user1.Size = new Size(110, 22);
 			this._cbx_pickup_user1.Name = "cbx_pickup_user1";
-			this._cbx_pickup_user1.Text = "pickup_user1";
+			this._cbx_pickup_user1.Text = "ユーザー1";
 			this._cbx_pickup_user1.TabIndex = 14;
 			this._pnl_pickup.Controls.Add(this._cbx_pickup_user1);
 			//
@@ -5417,7 +5417,7 @@ namespace EvviZo
 			this._lbl_dm_user5_comment.Location = new Point(244, 24);
 			this._lbl_dm_user5_comment.Size = new Size(110, 20);
 			this._lbl_dm_user5_comment.Name = "lbl_dm_user5_comment";
-			this._lbl_dm_user5_comment.Text = "dm_user5_comment";
+			this._lbl_dm_user5_comment.Text = "コメント";
 			this._lbl_dm_user5_comment.TabIndex = 2;
 			this._pnl_dm_user5.Controls.Add(this._lbl_dm_user5_comment);
 			//
@@ -5426,7 +5426,7 @@ namespace EvviZo
 			this._lbl_dm_user5_title.Location = new Point(362, 24);
 			this._lbl_dm_user5_title.Size = new Size(110, 20);
 			this._lbl_dm_user5_title.Name = "lbl_dm_user5_title";
-			this._lbl_dm_user5_title.Text = "dm_user5_title";
+			this._lbl_dm_user5_title.Text = "タイトル";
 			this._lbl_dm_user5_title.TabIndex = 3;
 			this._pnl_dm_user5.Controls.Add(this._lbl_dm_user5_title);
 			//
@@ -5444,7 +5444,7 @@ namespace EvviZo
 			this._lbl_dm_user4_comment.Location = new Point(244, 24);
 			this._lbl_dm_user4_comment.Size = new Size(110, 20);
 			this._lbl_dm_user4_comment.Name = "lbl_dm_user4_comment";
-			this._lbl_dm_user4_comment.Text = "dm_user4_comment";
+			this._lbl_dm_user4_comment.Text = "コメント";
 			this._lbl_dm_user4_comment.TabIndex = 2;
 			this._pnl_dm_user4.Controls.Add(this._lbl_dm_user4_comment);
 			//
@@ -5453,7 +5453,7 @@ namespace EvviZo
 			this._lbl_dm_user4_title.Location = new Point(362, 24);
 			this._lbl_dm_user4_title.Size = new Size(110, 20);
 			this._lbl_dm_user4_title.Name = "lbl_dm_user4_title";
-			this._lbl_dm_user4_title.Text = "dm_user4_title";
+			this._lbl_dm_user4_title.Text = "タイトル";
 			this._lbl_dm_user4_title.TabIndex = 3;
 			this._pnl_dm_user4.Controls.Add(this._lbl_dm_user4_title);
 			//
@@ -5471,7 +5471,7 @@ namespace EvviZo
 			this._lbl_dm_user3_comment.Location = new Point(244, 24);
 			this._lbl_dm_user3_comment.Size = new Size(110, 20);
 			this._lbl_dm_user3_comment.Name = "lbl_dm_user3_comment";
-			this._lbl_dm_user3_comment.Text = "dm_user3_comment";
+			this._lbl_dm_user3_comment.Text = "コメント";
 			this._lbl_dm_user3_comment.TabIndex = 2;
 			this._pnl_dm_user3.Controls.Add(this._lbl_dm_user3_comment);
 			//
@@ -5480,7 +5480,7 @@ namespace EvviZo
 			this._lbl_dm_user3_title.Location = new Point(362, 24);
 			this._lbl_dm_user3_title.Size = new Size(110, 20);
 			this._lbl_dm_user3_title.Name = "lbl_dm_user3_title";
-			this._lbl_dm_user3_title.Text = "dm_user3_title";
+			this._lbl_dm_user3_title.Text = "タイトル";
 			this._lbl_dm_user3_title.TabIndex = 3;
 			this._pnl_dm_user3.Controls.Add(this._lbl_dm_user3_title);
 			//
@@ -5498,7 +5498,7 @@ namespace EvviZo
 			this._lbl_dm_user2_comment.Location = new Point(244, 24);
 			this._lbl_dm_user2_comment.Size = new Size(110, 20);
 			this._lbl_dm_user2_comment.Name = "lbl_dm_user2_comment";
-			this._lbl_dm_user2_comment.Text = "dm_user2_comment";
+			this._lbl_dm_user2_comment.Text = "コメント";
 			this._lbl_dm_user2_comment.TabIndex = 2;
 			this._pnl_dm_user2.Controls.Add(this._lbl_dm_user2_comment);
 			//
@@ -5507,7 +5507,7 @@ namespace EvviZo
 			this._lbl_dm_user2_title.Location = new Point(362, 24);
 			this._lbl_dm_user2_title.Size = new Size(110, 20);
 			this._lbl_dm_user2_title.Name = "lbl_dm_user2_title";
-			this._lbl_dm_user2_title.Text = "dm_user2_title";
+			this._lbl_dm_user2_title.Text = "タイトル";
 			this._lbl_dm_user2_title.TabIndex = 3;
 			this._pnl_dm_user2.Controls.Add(this._lbl_dm_user2_title);
 			//
@@ -5532,7 +5532,7 @@ namespace EvviZo
 			this._lbl_pickup_user5.Location = new Point(362, 114);
 			this._lbl_pickup_user5.Size = new Size(110, 20);
 			this._lbl_pickup_user5.Name = "lbl_pickup_user5";
-			this._lbl_pickup_user5.Text = "pickup_user5";
+			this._lbl_pickup_user5.Text = "";
 			this._lbl_pickup_user5.TabIndex = 15;
 			this._pnl_pickup.Controls.Add(this._lbl_pickup_user5);
 			//
@@ -5541,7 +5541,7 @@ namespace EvviZo
 			this._lbl_pickup_user4.Location = new Point(8, 144);
 			this._lbl_pickup_user4.Size = new Size(110, 20);
 			this._lbl_pickup_user4.Name = "lbl_pickup_user4";
-			this._lbl_pickup_user4.Text = "pickup_user4";
+			this._lbl_pickup_user4.Text = "";
 			this._lbl_pickup_user4.TabIndex = 16;
 			this._pnl_pickup.Controls.Add(this._lbl_pickup_user4);
 			//
@@ -5550,7 +5550,7 @@ namespace EvviZo
 			this._lbl_pickup_user3.Location = new Point(126, 144);
 			this._lbl_pickup_user3.Size = new Size(110, 20);
 			this._lbl_pickup_user3.Name = "lbl_pickup_user3";
-			this._lbl_pickup_user3.Text = "pickup_user3";
+			this._lbl_pickup_user3.Text = "";
 			this._lbl_pickup_user3.TabIndex = 17;
 			this._pnl_pickup.Controls.Add(this._lbl_pickup_user3);
 			//
@@ -5559,7 +5559,7 @@ namespace EvviZo
 			this._lbl_pickup_user2.Location = new Point(244, 144);
 			this._lbl_pickup_user2.Size = new Size(110, 20);
 			this._lbl_pickup_user2.Name = "lbl_pickup_user2";
-			this._lbl_pickup_user2.Text = "pickup_user2";
+			this._lbl_pickup_user2.Text = "";
 			this._lbl_pickup_user2.TabIndex = 18;
 			this._pnl_pickup.Controls.Add(this._lbl_pickup_user2);
 			//
@@ -5568,7 +5568,7 @@ namespace EvviZo
 			this._lbl_pickup_user1.Location = new Point(362, 144);
 			this._lbl_pickup_user1.Size = new Size(110, 20);
 			this._lbl_pickup_user1.Name = "lbl_pickup_user1";
-			this._lbl_pickup_user1.Text = "pickup_user1";
+			this._lbl_pickup_user1.Text = "";
 			this._lbl_pickup_user1.TabIndex = 19;
 			this._pnl_pickup.Controls.Add(this._lbl_pickup_user1);
 			//
@@ -5586,7 +5586,7 @@ namespace EvviZo
 			this._lbl_warn_importfile.Location = new Point(8, 24);
 			this._lbl_warn_importfile.Size = new Size(110, 20);
 			this._lbl_warn_importfile.Name = "lbl_warn_importfile";
-			this._lbl_warn_importfile.Text = "warn_importfile";
+			this._lbl_warn_importfile.Text = "";
 			this._lbl_warn_importfile.TabIndex = 0;
 			this._Panel21.Controls.Add(this._lbl_warn_importfile);
 			//
@@ -5595,14 +5595,14 @@ namespace EvviZo
 			this._lbl_info_product.Location = new Point(126, 24);
 			this._lbl_info_product.Size = new Size(110, 20);
 			this._lbl_info_product.Name = "lbl_info_product";
-			this._lbl_info_product.Text = "info_product";
+			this._lbl_info_product.Text = "";
 			this._lbl_info_product.TabIndex = 1;
 			this._Panel21.Controls.Add(this._lbl_info_product);
 			//
 			// C1DockingTabPage25
 			//
 			this._C1DockingTabPage25.Name = "C1DockingTabPage25";
-			this._C1DockingTabPage25.Text = "C1DockingTabPage25";
+			this._C1DockingTabPage25.Text = "";
 			this._C1DockingTabPage25.AutoScroll = true;
 			this._c1tab_import_pickup.Controls.Add(this._C1DockingTabPage25);
 			//
@@ -5611,7 +5611,7 @@ namespace EvviZo
 			this._cbx_normal_alive_only.Location = new Point(8, 24);
 			this._cbx_normal_alive_only.Size = new Size(110, 22);
 			this._cbx_normal_alive_only.Name = "cbx_normal_alive_only";
-			this._cbx_normal_alive_only.Text = "normal_alive_only";
+			this._cbx_normal_alive_only.Text = "生存のみ";
 			this._cbx_normal_alive_only.TabIndex = 0;
 			this._C1DockingTabPage25.Controls.Add(this._cbx_normal_alive_only);
 			//
@@ -5620,7 +5620,7 @@ namespace EvviZo
 			this._btn_DEBUG_lastdate.Location = new Point(126, 24);
 			this._btn_DEBUG_lastdate.Size = new Size(110, 28);
 			this._btn_DEBUG_lastdate.Name = "btn_DEBUG_lastdate";
-			this._btn_DEBUG_lastdate.Text = "DEBUG_lastdate";
+			this._btn_DEBUG_lastdate.Text = "";
 			this._btn_DEBUG_lastdate.TabIndex = 1;
 			this._btn_DEBUG_lastdate.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_DEBUG_lastdate);
@@ -5630,7 +5630,7 @@ namespace EvviZo
 			this._btn_fila_nextmonth.Location = new Point(244, 24);
 			this._btn_fila_nextmonth.Size = new Size(110, 28);
 			this._btn_fila_nextmonth.Name = "btn_fila_nextmonth";
-			this._btn_fila_nextmonth.Text = "fila_nextmonth";
+			this._btn_fila_nextmonth.Text = "来月";
 			this._btn_fila_nextmonth.TabIndex = 2;
 			this._btn_fila_nextmonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_fila_nextmonth);
@@ -5640,7 +5640,7 @@ namespace EvviZo
 			this._btn_fila_thismonth.Location = new Point(362, 24);
 			this._btn_fila_thismonth.Size = new Size(110, 28);
 			this._btn_fila_thismonth.Name = "btn_fila_thismonth";
-			this._btn_fila_thismonth.Text = "fila_thismonth";
+			this._btn_fila_thismonth.Text = "今月";
 			this._btn_fila_thismonth.TabIndex = 3;
 			this._btn_fila_thismonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_fila_thismonth);
@@ -5650,7 +5650,7 @@ namespace EvviZo
 			this._btn_vac_nextmonth.Location = new Point(8, 54);
 			this._btn_vac_nextmonth.Size = new Size(110, 28);
 			this._btn_vac_nextmonth.Name = "btn_vac_nextmonth";
-			this._btn_vac_nextmonth.Text = "vac_nextmonth";
+			this._btn_vac_nextmonth.Text = "来月";
 			this._btn_vac_nextmonth.TabIndex = 4;
 			this._btn_vac_nextmonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_vac_nextmonth);
@@ -5660,7 +5660,7 @@ namespace EvviZo
 			this._btn_vac_thismonth.Location = new Point(126, 54);
 			this._btn_vac_thismonth.Size = new Size(110, 28);
 			this._btn_vac_thismonth.Name = "btn_vac_thismonth";
-			this._btn_vac_thismonth.Text = "vac_thismonth";
+			this._btn_vac_thismonth.Text = "今月";
 			this._btn_vac_thismonth.TabIndex = 5;
 			this._btn_vac_thismonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_vac_thismonth);
@@ -5670,7 +5670,7 @@ namespace EvviZo
 			this._btn_nomi_nextmonth.Location = new Point(244, 54);
 			this._btn_nomi_nextmonth.Size = new Size(110, 28);
 			this._btn_nomi_nextmonth.Name = "btn_nomi_nextmonth";
-			this._btn_nomi_nextmonth.Text = "nomi_nextmonth";
+			this._btn_nomi_nextmonth.Text = "来月";
 			this._btn_nomi_nextmonth.TabIndex = 6;
 			this._btn_nomi_nextmonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_nomi_nextmonth);
@@ -5680,7 +5680,7 @@ namespace EvviZo
 			this._btn_nomi_thismonth.Location = new Point(362, 54);
 			this._btn_nomi_thismonth.Size = new Size(110, 28);
 			this._btn_nomi_thismonth.Name = "btn_nomi_thismonth";
-			this._btn_nomi_thismonth.Text = "nomi_thismonth";
+			this._btn_nomi_thismonth.Text = "今月";
 			this._btn_nomi_thismonth.TabIndex = 7;
 			this._btn_nomi_thismonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_nomi_thismonth);
@@ -5690,7 +5690,7 @@ namespace EvviZo
 			this._btn_kyoken_nextmonth.Location = new Point(8, 84);
 			this._btn_kyoken_nextmonth.Size = new Size(110, 28);
 			this._btn_kyoken_nextmonth.Name = "btn_kyoken_nextmonth";
-			this._btn_kyoken_nextmonth.Text = "kyoken_nextmonth";
+			this._btn_kyoken_nextmonth.Text = "来月";
 			this._btn_kyoken_nextmonth.TabIndex = 8;
 			this._btn_kyoken_nextmonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_kyoken_nextmonth);
@@ -5700,7 +5700,7 @@ namespace EvviZo
 			this._btn_kyoken_thismonth.Location = new Point(126, 84);
 			this._btn_kyoken_thismonth.Size = new Size(110, 28);
 			this._btn_kyoken_thismonth.Name = "btn_kyoken_thismonth";
-			this._btn_kyoken_thismonth.Text = "kyoken_thismonth";
+			this._btn_kyoken_thismonth.Text = "今月";
 			this._btn_kyoken_thismonth.TabIndex = 9;
 			this._btn_kyoken_thismonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_kyoken_thismonth);
@@ -5710,7 +5710,7 @@ namespace EvviZo
 			this._btn_kyokenissue_nextmonth.Location = new Point(244, 84);
 			this._btn_kyokenissue_nextmonth.Size = new Size(110, 28);
 			this._btn_kyokenissue_nextmonth.Name = "btn_kyokenissue_nextmonth";
-			this._btn_kyokenissue_nextmonth.Text = "kyokenissue_nextmonth";
+			this._btn_kyokenissue_nextmonth.Text = "来月";
 			this._btn_kyokenissue_nextmonth.TabIndex = 10;
 			this._btn_kyokenissue_nextmonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_kyokenissue_nextmonth);
@@ -5720,7 +5720,7 @@ namespace EvviZo
 			this._btn_kyokenissue_thismonth.Location = new Point(362, 84);
 			this._btn_kyokenissue_thismonth.Size = new Size(110, 28);
 			this._btn_kyokenissue_thismonth.Name = "btn_kyokenissue_thismonth";
-			this._btn_kyokenissue_thismonth.Text = "kyokenissue_thismonth";
+			this._btn_kyokenissue_thismonth.Text = "今月";
 			this._btn_kyokenissue_thismonth.TabIndex = 11;
 			this._btn_kyokenissue_thismonth.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_kyokenissue_thismonth);
@@ -5730,7 +5730,7 @@ namespace EvviZo
 			this._lbl_fila_cap.Location = new Point(8, 114);
 			this._lbl_fila_cap.Size = new Size(110, 20);
 			this._lbl_fila_cap.Name = "lbl_fila_cap";
-			this._lbl_fila_cap.Text = "fila_cap";
+			this._lbl_fila_cap.Text = "フィラリア";
 			this._lbl_fila_cap.TabIndex = 12;
 			this._C1DockingTabPage25.Controls.Add(this._lbl_fila_cap);
 			//
@@ -5739,7 +5739,7 @@ namespace EvviZo
 			this._lbl_vac_cap.Location = new Point(126, 114);
 			this._lbl_vac_cap.Size = new Size(110, 20);
 			this._lbl_vac_cap.Name = "lbl_vac_cap";
-			this._lbl_vac_cap.Text = "vac_cap";
+			this._lbl_vac_cap.Text = "ワクチン";
 			this._lbl_vac_cap.TabIndex = 13;
 			this._C1DockingTabPage25.Controls.Add(this._lbl_vac_cap);
 			//
@@ -5748,7 +5748,7 @@ namespace EvviZo
 			this._lbl_nomi_cap.Location = new Point(244, 114);
 			this._lbl_nomi_cap.Size = new Size(110, 20);
 			this._lbl_nomi_cap.Name = "lbl_nomi_cap";
-			this._lbl_nomi_cap.Text = "nomi_cap";
+			this._lbl_nomi_cap.Text = "ノミ";
 			this._lbl_nomi_cap.TabIndex = 14;
 			this._C1DockingTabPage25.Controls.Add(this._lbl_nomi_cap);
 			//
@@ -5757,7 +5757,7 @@ namespace EvviZo
 			this._lbl_kyoken_cap.Location = new Point(362, 114);
 			this._lbl_kyoken_cap.Size = new Size(110, 20);
 			this._lbl_kyoken_cap.Name = "lbl_kyoken_cap";
-			this._lbl_kyoken_cap.Text = "kyoken_cap";
+			this._lbl_kyoken_cap.Text = "狂犬病";
 			this._lbl_kyoken_cap.TabIndex = 15;
 			this._C1DockingTabPage25.Controls.Add(this._lbl_kyoken_cap);
 			//
@@ -5766,7 +5766,7 @@ namespace EvviZo
 			this._lbl_kyokenissue_cap.Location = new Point(8, 144);
 			this._lbl_kyokenissue_cap.Size = new Size(110, 20);
 			this._lbl_kyokenissue_cap.Name = "lbl_kyokenissue_cap";
-			this._lbl_kyokenissue_cap.Text = "kyokenissue_cap";
+			this._lbl_kyokenissue_cap.Text = "狂犬病交付一覧";
 			this._lbl_kyokenissue_cap.TabIndex = 16;
 			this._C1DockingTabPage25.Controls.Add(this._lbl_kyokenissue_cap);
 			//
@@ -5775,7 +5775,7 @@ namespace EvviZo
 			this._Label21.Location = new Point(126, 144);
 			this._Label21.Size = new Size(110, 20);
 			this._Label21.Name = "Label21";
-			this._Label21.Text = "Label21";
+			this._Label21.Text = "";
 			this._Label21.TabIndex = 17;
 			this._C1DockingTabPage25.Controls.Add(this._Label21);
 			//
@@ -5784,7 +5784,7 @@ namespace EvviZo
 			this._lbl_fileimport_xls_warning.Location = new Point(362, 84);
 			this._lbl_fileimport_xls_warning.Size = new Size(110, 20);
 			this._lbl_fileimport_xls_warning.Name = "lbl_fileimport_xls_warning";
-			this._lbl_fileimport_xls_warning.Text = "fileimport_xls_warning";
+			this._lbl_fileimport_xls_warning.Text = "";
 			this._lbl_fileimport_xls_warning.TabIndex = 11;
 			this._pnl_fileimport.Controls.Add(this._lbl_fileimport_xls_warning);
 			//
@@ -5793,7 +5793,7 @@ namespace EvviZo
 			this._btn_dummy.Location = new Point(244, 144);
 			this._btn_dummy.Size = new Size(110, 28);
 			this._btn_dummy.Name = "btn_dummy";
-			this._btn_dummy.Text = "dummy";
+			this._btn_dummy.Text = "";
 			this._btn_dummy.TabIndex = 18;
 			this._btn_dummy.UseVisualStyleBackColor = true;
 			this._C1DockingTabPage25.Controls.Add(this._btn_dummy);
@@ -5803,7 +5803,7 @@ namespace EvviZo
 			this._Label53.Location = new Point(362, 144);
 			this._Label53.Size = new Size(110, 20);
 			this._Label53.Name = "Label53";
-			this._Label53.Text = "Label53";
+			this._Label53.Text = "";
 			this._Label53.TabIndex = 19;
 			this._C1DockingTabPage25.Controls.Add(this._Label53);
 			//
@@ -5821,7 +5821,7 @@ namespace EvviZo
 			this._btn_dmy_2.Location = new Point(8, 24);
 			this._btn_dmy_2.Size = new Size(110, 28);
 			this._btn_dmy_2.Name = "btn_dmy_2";
-			this._btn_dmy_2.Text = "dmy_2";
+			this._btn_dmy_2.Text = "";
 			this._btn_dmy_2.TabIndex = 0;
 			this._btn_dmy_2.UseVisualStyleBackColor = true;
 			this._pnl_vac_medic.Controls.Add(this._btn_dmy_2);
@@ -5831,7 +5831,7 @@ namespace EvviZo
 			this._Button4.Location = new Point(126, 24);
 			this._Button4.Size = new Size(110, 28);
 			this._Button4.Name = "Button4";
-			this._Button4.Text = "Button4";
+			this._Button4.Text = "";
 			this._Button4.TabIndex = 1;
 			this._Button4.UseVisualStyleBackColor = true;
 			this._pnl_vac_medic.Controls.Add(this._Button4);
@@ -5841,7 +5841,7 @@ namespace EvviZo
 			this._Button5.Location = new Point(244, 24);
 			this._Button5.Size = new Size(110, 28);
 			this._Button5.Name = "Button5";
-			this._Button5.Text = "Button5";
+			this._Button5.Text = "";
 			this._Button5.TabIndex = 2;
 			this._Button5.UseVisualStyleBackColor = true;
 			this._pnl_vac_medic.Controls.Add(this._Button5);
@@ -5860,7 +5860,7 @@ namespace EvviZo
 			this._rbtn_fila_all.Location = new Point(8, 24);
 			this._rbtn_fila_all.Size = new Size(110, 22);
 			this._rbtn_fila_all.Name = "rbtn_fila_all";
-			this._rbtn_fila_all.Text = "fila_all";
+			this._rbtn_fila_all.Text = "全て";
 			this._rbtn_fila_all.TabIndex = 0;
 			this._pnl_petkind_userdef_date_range.Controls.Add(this._rbtn_fila_all);
 			//
@@ -5878,7 +5878,7 @@ namespace EvviZo
 			this._Label54.Location = new Point(8, 24);
 			this._Label54.Size = new Size(110, 20);
 			this._Label54.Name = "Label54";
-			this._Label54.Text = "Label54";
+			this._Label54.Text = "薬品";
 			this._Label54.TabIndex = 0;
 			this._pnl_fila_medic.Controls.Add(this._Label54);
 			//
@@ -5896,7 +5896,7 @@ namespace EvviZo
 			this._Label57.Location = new Point(8, 24);
 			this._Label57.Size = new Size(110, 20);
 			this._Label57.Name = "Label57";
-			this._Label57.Text = "Label57";
+			this._Label57.Text = "薬品";
 			this._Label57.TabIndex = 0;
 			this._pnl_nomi_medic.Controls.Add(this._Label57);
 			//
@@ -5905,7 +5905,7 @@ namespace EvviZo
 			this._lbl_fila_medic.Location = new Point(126, 24);
 			this._lbl_fila_medic.Size = new Size(110, 20);
 			this._lbl_fila_medic.Name = "lbl_fila_medic";
-			this._lbl_fila_medic.Text = "fila_medic";
+			this._lbl_fila_medic.Text = "";
 			this._lbl_fila_medic.TabIndex = 1;
 			this._pnl_fila_medic.Controls.Add(this._lbl_fila_medic);
 			//
@@ -5914,7 +5914,7 @@ namespace EvviZo
 			this._btn_fila_medic_edit.Location = new Point(244, 24);
 			this._btn_fila_medic_edit.Size = new Size(110, 28);
 			this._btn_fila_medic_edit.Name = "btn_fila_medic_edit";
-			this._btn_fila_medic_edit.Text = "fila_medic_edit";
+			this._btn_fila_medic_edit.Text = "薬品選択";
 			this._btn_fila_medic_edit.TabIndex = 2;
 			this._btn_fila_medic_edit.UseVisualStyleBackColor = true;
 			this._pnl_fila_medic.Controls.Add(this._btn_fila_medic_edit);
@@ -5924,7 +5924,7 @@ namespace EvviZo
 			this._btn_vac_medic_edit.Location = new Point(362, 24);
 			this._btn_vac_medic_edit.Size = new Size(110, 28);
 			this._btn_vac_medic_edit.Name = "btn_vac_medic_edit";
-			this._btn_vac_medic_edit.Text = "vac_medic_edit";
+			this._btn_vac_medic_edit.Text = "ワクチン選択";
 			this._btn_vac_medic_edit.TabIndex = 3;
 			this._btn_vac_medic_edit.UseVisualStyleBackColor = true;
 			this._pnl_vac_medic.Controls.Add(this._btn_vac_medic_edit);
@@ -5934,7 +5934,7 @@ namespace EvviZo
 			this._lbl_vac_medic.Location = new Point(8, 54);
 			this._lbl_vac_medic.Size = new Size(110, 20);
 			this._lbl_vac_medic.Name = "lbl_vac_medic";
-			this._lbl_vac_medic.Text = "vac_medic";
+			this._lbl_vac_medic.Text = "";
 			this._lbl_vac_medic.TabIndex = 4;
 			this._pnl_vac_medic.Controls.Add(this._lbl_vac_medic);
 			//
@@ -5943,7 +5943,7 @@ namespace EvviZo
 			this._btn_nomi_medic_edit.Location = new Point(126, 24);
 			this._btn_nomi_medic_edit.Size = new Size(110, 28);
 			this._btn_nomi_medic_edit.Name = "btn_nomi_medic_edit";
-			this._btn_nomi_medic_edit.Text = "nomi_medic_edit";
+			this._btn_nomi_medic_edit.Text = "薬品選択";
 			this._btn_nomi_medic_edit.TabIndex = 1;
 			this._btn_nomi_medic_edit.UseVisualStyleBackColor = true;
 			this._pnl_nomi_medic.Controls.Add(this._btn_nomi_medic_edit);
@@ -5953,7 +5953,7 @@ namespace EvviZo
 			this._lbl_nomi_medic.Location = new Point(244, 24);
 			this._lbl_nomi_medic.Size = new Size(110, 20);
 			this._lbl_nomi_medic.Name = "lbl_nomi_medic";
-			this._lbl_nomi_medic.Text = "nomi_medic";
+			this._lbl_nomi_medic.Text = "";
 			this._lbl_nomi_medic.TabIndex = 2;
 			this._pnl_nomi_medic.Controls.Add(this._lbl_nomi_medic);
 			//
@@ -5962,7 +5962,7 @@ namespace EvviZo
 			this._rbtn_fila_medic_select.Location = new Point(362, 24);
 			this._rbtn_fila_medic_select.Size = new Size(110, 22);
 			this._rbtn_fila_medic_select.Name = "rbtn_fila_medic_select";
-			this._rbtn_fila_medic_select.Text = "fila_medic_select";
+			this._rbtn_fila_medic_select.Text = "選択";
 			this._rbtn_fila_medic_select.TabIndex = 3;
 			this._pnl_fila_medic.Controls.Add(this._rbtn_fila_medic_select);
 			//
@@ -5971,7 +5971,7 @@ namespace EvviZo
 			this._rbtn_fila_medic_all.Location = new Point(8, 54);
 			this._rbtn_fila_medic_all.Size = new Size(110, 22);
 			this._rbtn_fila_medic_all.Name = "rbtn_fila_medic_all";
-			this._rbtn_fila_medic_all.Text = "fila_medic_all";
+			this._rbtn_fila_medic_all.Text = "全て";
 			this._rbtn_fila_medic_all.TabIndex = 4;
 			this._pnl_fila_medic.Controls.Add(this._rbtn_fila_medic_all);
 			//
@@ -5980,7 +5980,7 @@ namespace EvviZo
 			this._rbtn_vac_medic_select.Location = new Point(126, 54);
 			this._rbtn_vac_medic_select.Size = new Size(110, 22);
 			this._rbtn_vac_medic_select.Name = "rbtn_vac_medic_select";
-			this._rbtn_vac_medic_select.Text = "vac_medic_select";
+			this._rbtn_vac_medic_select.Text = "選択";
 			this._rbtn_vac_medic_select.TabIndex = 5;
 			this._pnl_vac_medic.Controls.Add(this._rbtn_vac_medic_select);
 			//
@@ -5989,7 +5989,7 @@ namespace EvviZo
 			this._rbtn_nomi_medic_select.Location = new Point(362, 24);
 			this._rbtn_nomi_medic_select.Size = new Size(110, 22);
 			this._rbtn_nomi_medic_select.Name = "rbtn_nomi_medic_select";
-			this._rbtn_nomi_medic_select.Text = "nomi_medic_select";
+			this._rbtn_nomi_medic_select.Text = "選択";
 			this._rbtn_nomi_medic_select.TabIndex = 3;
 			this._pnl_nomi_medic.Controls.Add(this._rbtn_nomi_medic_select);
 			//
@@ -5998,7 +5998,7 @@ namespace EvviZo
 			this._rbtn_vac_medic_all.Location = new Point(244, 54);
 			this._rbtn_vac_medic_all.Size = new Size(110, 22);
 			this._rbtn_vac_medic_all.Name = "rbtn_vac_medic_all";
-			this._rbtn_vac_medic_all.Text = "vac_medic_all";
+			this._rbtn_vac_medic_all.Text = "全て";
 			this._rbtn_vac_medic_all.TabIndex = 6;
 			this._pnl_vac_medic.Controls.Add(this._rbtn_vac_medic_all);
 			//
@@ -6007,7 +6007,7 @@ namespace EvviZo
 			this._rbtn_nomi_medic_all.Location = new Point(8, 54);
 			this._rbtn_nomi_medic_all.Size = new Size(110, 22);
 			this._rbtn_nomi_medic_all.Name = "rbtn_nomi_medic_all";
-			this._rbtn_nomi_medic_all.Text = "nomi_medic_all";
+			this._rbtn_nomi_medic_all.Text = "全て";
 			this._rbtn_nomi_medic_all.TabIndex = 4;
 			this._pnl_nomi_medic.Controls.Add(this._rbtn_nomi_medic_all);
 			//
@@ -6016,7 +6016,7 @@ namespace EvviZo
 			this._Label8.Location = new Point(126, 54);
 			this._Label8.Size = new Size(110, 20);
 			this._Label8.Name = "Label8";
-			this._Label8.Text = "Label8";
+			this._Label8.Text = "";
 			this._Label8.TabIndex = 5;
 			this._pnl_nomi_medic.Controls.Add(this._Label8);
 			//
@@ -6025,7 +6025,7 @@ namespace EvviZo
 			this._rbtn_orderby_date_by_select.Location = new Point(244, 54);
 			this._rbtn_orderby_date_by_select.Size = new Size(110, 22);
 			this._rbtn_orderby_date_by_select.Name = "rbtn_orderby_date_by_select";
-			this._rbtn_orderby_date_by_select.Text = "orderby_date_by_select";
+			this._rbtn_orderby_date_by_select.Text = "選択日付順";
 			this._rbtn_orderby_date_by_select.TabIndex = 6;
 			this._pnl_nomi_medic.Controls.Add(this._rbtn_orderby_date_by_select);
 			//
@@ -6035,7 +6035,7 @@ namespace EvviZo
 			this._gbx_kyokenissue_new.Size = new Size(480, 230);
 			this._gbx_kyokenissue_new.AutoSize = false;
 			this._gbx_kyokenissue_new.Name = "gbx_kyokenissue_new";
-			this._gbx_kyokenissue_new.Text = "kyokenissue_new";
+			this._gbx_kyokenissue_new.Text = "新規";
 			this._gbx_kyokenissue_new.TabIndex = 24;
 			this._C1DockingTabPage25.Controls.Add(this._gbx_kyokenissue_new);
 			//
@@ -6044,7 +6044,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_none_new.Location = new Point(8, 24);
 			this._rbtn_kyokenissue_none_new.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_none_new.Name = "rbtn_kyokenissue_none_new";
-			this._rbtn_kyokenissue_none_new.Text = "kyokenissue_none_new";
+			this._rbtn_kyokenissue_none_new.Text = "新規以外";
 			this._rbtn_kyokenissue_none_new.TabIndex = 0;
 			this._gbx_kyokenissue_new.Controls.Add(this._rbtn_kyokenissue_none_new);
 			//
@@ -6053,7 +6053,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_new.Location = new Point(126, 24);
 			this._rbtn_kyokenissue_new.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_new.Name = "rbtn_kyokenissue_new";
-			this._rbtn_kyokenissue_new.Text = "kyokenissue_new";
+			this._rbtn_kyokenissue_new.Text = "新規";
 			this._rbtn_kyokenissue_new.TabIndex = 1;
 			this._gbx_kyokenissue_new.Controls.Add(this._rbtn_kyokenissue_new);
 			//
@@ -6062,7 +6062,7 @@ namespace EvviZo
 			this._rbtn_kyokenissue_both_new.Location = new Point(244, 24);
 			this._rbtn_kyokenissue_both_new.Size = new Size(110, 22);
 			this._rbtn_kyokenissue_both_new.Name = "rbtn_kyokenissue_both_new";
-			this._rbtn_kyokenissue_both_new.Text = "kyokenissue_both_new";
+			this._rbtn_kyokenissue_both_new.Text = "両方";
 			this._rbtn_kyokenissue_both_new.TabIndex = 2;
 			this._gbx_kyokenissue_new.Controls.Add(this._rbtn_kyokenissue_both_new);
 			//
@@ -6072,7 +6072,7 @@ namespace EvviZo
 			this._GroupBox3.Size = new Size(480, 230);
 			this._GroupBox3.AutoSize = false;
 			this._GroupBox3.Name = "GroupBox3";
-			this._GroupBox3.Text = "GroupBox3";
+			this._GroupBox3.Text = "";
 			this._GroupBox3.TabIndex = 25;
 			this._C1DockingTabPage25.Controls.Add(this._GroupBox3);
 			//
@@ -6081,7 +6081,7 @@ namespace EvviZo
 			this._cbx_kyokenissue_owner.Location = new Point(8, 24);
 			this._cbx_kyokenissue_owner.Size = new Size(110, 22);
 			this._cbx_kyokenissue_owner.Name = "cbx_kyokenissue_owner";
-			this._cbx_kyokenissue_owner.Text = "kyokenissue_owner";
+			this._cbx_kyokenissue_owner.Text = "飼主";
 			this._cbx_kyokenissue_owner.TabIndex = 0;
 			this._GroupBox3.Controls.Add(this._cbx_kyokenissue_owner);
 			//
@@ -6090,7 +6090,7 @@ namespace EvviZo
 			this._Label55.Location = new Point(126, 24);
 			this._Label55.Size = new Size(110, 20);
 			this._Label55.Name = "Label55";
-			this._Label55.Text = "Label55";
+			this._Label55.Text = "";
 			this._Label55.TabIndex = 1;
 			this._GroupBox3.Controls.Add(this._Label55);
 			//
@@ -6099,7 +6099,7 @@ namespace EvviZo
 			this._rbtn_vac_vacchk.Location = new Point(244, 24);
 			this._rbtn_vac_vacchk.Size = new Size(110, 22);
 			this._rbtn_vac_vacchk.Name = "rbtn_vac_vacchk";
-			this._rbtn_vac_vacchk.Text = "vac_vacchk";
+			this._rbtn_vac_vacchk.Text = "ワクチンチェック";
 			this._rbtn_vac_vacchk.TabIndex = 2;
 			this._GroupBox3.Controls.Add(this._rbtn_vac_vacchk);
 			//
@@ -6108,7 +6108,7 @@ namespace EvviZo
 			this._lbl_printsetting_is_usedtackseal_info.Location = new Point(362, 264);
 			this._lbl_printsetting_is_usedtackseal_info.Size = new Size(110, 20);
 			this._lbl_printsetting_is_usedtackseal_info.Name = "lbl_printsetting_is_usedtackseal_info";
-			this._lbl_printsetting_is_usedtackseal_info.Text = "printsetting_is_usedtackseal_info";
+			this._lbl_printsetting_is_usedtackseal_info.Text = "";
 			this._lbl_printsetting_is_usedtackseal_info.TabIndex = 35;
 			this._gbx_printsetting.Controls.Add(this._lbl_printsetting_is_usedtackseal_info);
 			//
@@ -6117,7 +6117,7 @@ namespace EvviZo
 			this._rbtn_usedtackseal_rest.Location = new Point(8, 24);
 			this._rbtn_usedtackseal_rest.Size = new Size(110, 22);
 			this._rbtn_usedtackseal_rest.Name = "rbtn_usedtackseal_rest";
-			this._rbtn_usedtackseal_rest.Text = "usedtackseal_rest";
+			this._rbtn_usedtackseal_rest.Text = "残りのシート";
 			this._rbtn_usedtackseal_rest.TabIndex = 0;
 			this._pnl_usedtackseal_rest.Controls.Add(this._rbtn_usedtackseal_rest);
 			//
@@ -6126,7 +6126,7 @@ namespace EvviZo
 			this._rbtn_usedtackseal_new.Location = new Point(362, 24);
 			this._rbtn_usedtackseal_new.Size = new Size(110, 22);
 			this._rbtn_usedtackseal_new.Name = "rbtn_usedtackseal_new";
-			this._rbtn_usedtackseal_new.Text = "usedtackseal_new";
+			this._rbtn_usedtackseal_new.Text = "新しいシート";
 			this._rbtn_usedtackseal_new.TabIndex = 3;
 			this._GroupBox3.Controls.Add(this._rbtn_usedtackseal_new);
 			//
@@ -6152,7 +6152,7 @@ namespace EvviZo
 			this._Label56.Location = new Point(244, 24);
 			this._Label56.Size = new Size(110, 20);
 			this._Label56.Name = "Label56";
-			this._Label56.Text = "Label56";
+			this._Label56.Text = "枚";
 			this._Label56.TabIndex = 2;
 			this._pnl_usedtackseal_rest.Controls.Add(this._Label56);
 			//
@@ -6161,7 +6161,7 @@ namespace EvviZo
 			this._Label51.Location = new Point(362, 24);
 			this._Label51.Size = new Size(110, 20);
 			this._Label51.Name = "Label51";
-			this._Label51.Text = "Label51";
+			this._Label51.Text = "";
 			this._Label51.TabIndex = 3;
 			this._pnl_usedtackseal_rest.Controls.Add(this._Label51);
 			//
@@ -6170,7 +6170,7 @@ namespace EvviZo
 			this._Label58.Location = new Point(8, 54);
 			this._Label58.Size = new Size(110, 20);
 			this._Label58.Name = "Label58";
-			this._Label58.Text = "Label58";
+			this._Label58.Text = "";
 			this._Label58.TabIndex = 4;
 			this._pnl_usedtackseal_rest.Controls.Add(this._Label58);
 			//
@@ -6180,7 +6180,7 @@ namespace EvviZo
 			this._GroupBox12.Size = new Size(480, 230);
 			this._GroupBox12.AutoSize = false;
 			this._GroupBox12.Name = "GroupBox12";
-			this._GroupBox12.Text = "GroupBox12";
+			this._GroupBox12.Text = "";
 			this._GroupBox12.TabIndex = 27;
 			this._C1DockingTabPage25.Controls.Add(this._GroupBox12);
 			//
@@ -6206,14 +6206,14 @@ namespace EvviZo
 			this._rbtn_email.Location = new Point(126, 24);
 			this._rbtn_email.Size = new Size(110, 22);
 			this._rbtn_email.Name = "rbtn_email";
-			this._rbtn_email.Text = "email";
+			this._rbtn_email.Text = "メール";
 			this._rbtn_email.TabIndex = 1;
 			this._pnl_email.Controls.Add(this._rbtn_email);
 			//
 			// C1DockingTabPage26
 			//
 			this._C1DockingTabPage26.Name = "C1DockingTabPage26";
-			this._C1DockingTabPage26.Text = "C1DockingTabPage26";
+			this._C1DockingTabPage26.Text = "";
 			this._C1DockingTabPage26.AutoScroll = true;
 			this._c1tab_import_pickup.Controls.Add(this._C1DockingTabPage26);
 			//
@@ -6223,7 +6223,7 @@ namespace EvviZo
 			this._GroupBox29.Size = new Size(480, 230);
 			this._GroupBox29.AutoSize = false;
 			this._GroupBox29.Name = "GroupBox29";
-			this._GroupBox29.Text = "GroupBox29";
+			this._GroupBox29.Text = "";
 			this._GroupBox29.TabIndex = 0;
 			this._C1DockingTabPage26.Controls.Add(this._GroupBox29);
 			//
@@ -6233,7 +6233,7 @@ namespace EvviZo
 			this._GroupBox30.Size = new Size(480, 230);
 			this._GroupBox30.AutoSize = false;
 			this._GroupBox30.Name = "GroupBox30";
-			this._GroupBox30.Text = "GroupBox30";
+			this._GroupBox30.Text = "";
 			this._GroupBox30.TabIndex = 1;
 			this._C1DockingTabPage26.Controls.Add(this._GroupBox30);
 			//
@@ -6251,7 +6251,7 @@ namespace EvviZo
 			this._Label62.Location = new Point(8, 24);
 			this._Label62.Size = new Size(110, 20);
 			this._Label62.Name = "Label62";
-			this._Label62.Text = "Label62";
+			this._Label62.Text = "";
 			this._Label62.TabIndex = 0;
 			this._Panel4.Controls.Add(this._Label62);
 			//
@@ -6260,7 +6260,7 @@ namespace EvviZo
 			this._Label63.Location = new Point(126, 24);
 			this._Label63.Size = new Size(110, 20);
 			this._Label63.Name = "Label63";
-			this._Label63.Text = "Label63";
+			this._Label63.Text = "";
 			this._Label63.TabIndex = 1;
 			this._Panel4.Controls.Add(this._Label63);
 			//
@@ -6277,7 +6277,7 @@ namespace EvviZo
 			this._btn_email_fileoutput.Location = new Point(244, 24);
 			this._btn_email_fileoutput.Size = new Size(110, 28);
 			this._btn_email_fileoutput.Name = "btn_email_fileoutput";
-			this._btn_email_fileoutput.Text = "email_fileoutput";
+			this._btn_email_fileoutput.Text = "ファイル出力";
 			this._btn_email_fileoutput.TabIndex = 2;
 			this._btn_email_fileoutput.UseVisualStyleBackColor = true;
 			this._pnl_email.Controls.Add(this._btn_email_fileoutput);
@@ -6287,7 +6287,7 @@ namespace EvviZo
 			this._btn_email_utility.Location = new Point(362, 24);
 			this._btn_email_utility.Size = new Size(110, 28);
 			this._btn_email_utility.Name = "btn_email_utility";
-			this._btn_email_utility.Text = "email_utility";
+			this._btn_email_utility.Text = "ユーティリティ";
 			this._btn_email_utility.TabIndex = 3;
 			this._btn_email_utility.UseVisualStyleBackColor = true;
 			this._pnl_email.Controls.Add(this._btn_email_utility);
@@ -6306,7 +6306,7 @@ namespace EvviZo
 			this._Label59.Location = new Point(8, 24);
 			this._Label59.Size = new Size(110, 20);
 			this._Label59.Name = "Label59";
-			this._Label59.Text = "Label59";
+			this._Label59.Text = "";
 			this._Label59.TabIndex = 0;
 			this._pnl_email_warn.Controls.Add(this._Label59);
 			//
@@ -6315,7 +6315,7 @@ namespace EvviZo
 			this._Label66.Location = new Point(126, 24);
 			this._Label66.Size = new Size(110, 20);
 			this._Label66.Name = "Label66";
-			this._Label66.Text = "Label66";
+			this._Label66.Text = "";
 			this._Label66.TabIndex = 1;
 			this._pnl_email_warn.Controls.Add(this._Label66);
 			//
@@ -6325,7 +6325,7 @@ namespace EvviZo
 			this._gbx_dm_email.Size = new Size(480, 230);
 			this._gbx_dm_email.AutoSize = false;
 			this._gbx_dm_email.Name = "gbx_dm_email";
-			this._gbx_dm_email.Text = "dm_email";
+			this._gbx_dm_email.Text = "メール";
 			this._gbx_dm_email.TabIndex = 3;
 			this._C1DockingTabPage26.Controls.Add(this._gbx_dm_email);
 			//
@@ -6334,7 +6334,7 @@ namespace EvviZo
 			this._Label67.Location = new Point(362, 24);
 			this._Label67.Size = new Size(110, 20);
 			this._Label67.Name = "Label67";
-			this._Label67.Text = "Label67";
+			this._Label67.Text = "";
 			this._Label67.TabIndex = 3;
 			this._gbx_dm_email.Controls.Add(this._Label67);
 			//
@@ -6343,7 +6343,7 @@ namespace EvviZo
 			this._lbl_email_P1_title.Location = new Point(8, 24);
 			this._lbl_email_P1_title.Size = new Size(110, 20);
 			this._lbl_email_P1_title.Name = "lbl_email_P1_title";
-			this._lbl_email_P1_title.Text = "email_P1_title";
+			this._lbl_email_P1_title.Text = "";
 			this._lbl_email_P1_title.TabIndex = 0;
 			this._pnl_email_P1.Controls.Add(this._lbl_email_P1_title);
 			//
@@ -6352,7 +6352,7 @@ namespace EvviZo
 			this._lbl_email_P1_regist_date.Location = new Point(126, 24);
 			this._lbl_email_P1_regist_date.Size = new Size(110, 20);
 			this._lbl_email_P1_regist_date.Name = "lbl_email_P1_regist_date";
-			this._lbl_email_P1_regist_date.Text = "email_P1_regist_date";
+			this._lbl_email_P1_regist_date.Text = "";
 			this._lbl_email_P1_regist_date.TabIndex = 1;
 			this._pnl_email_P1.Controls.Add(this._lbl_email_P1_regist_date);
 			//
@@ -6361,7 +6361,7 @@ namespace EvviZo
 			this._Label69.Location = new Point(8, 54);
 			this._Label69.Size = new Size(110, 20);
 			this._Label69.Name = "Label69";
-			this._Label69.Text = "Label69";
+			this._Label69.Text = "";
 			this._Label69.TabIndex = 4;
 			this._gbx_dm_email.Controls.Add(this._Label69);
 			//
@@ -6370,7 +6370,7 @@ namespace EvviZo
 			this._lbl_email_P1_unsent.Location = new Point(244, 24);
 			this._lbl_email_P1_unsent.Size = new Size(110, 20);
 			this._lbl_email_P1_unsent.Name = "lbl_email_P1_unsent";
-			this._lbl_email_P1_unsent.Text = "email_P1_unsent";
+			this._lbl_email_P1_unsent.Text = "";
 			this._lbl_email_P1_unsent.TabIndex = 2;
 			this._pnl_email_P1.Controls.Add(this._lbl_email_P1_unsent);
 			//
@@ -6379,7 +6379,7 @@ namespace EvviZo
 			this._lbl_email_P1_count.Location = new Point(362, 24);
 			this._lbl_email_P1_count.Size = new Size(110, 20);
 			this._lbl_email_P1_count.Name = "lbl_email_P1_count";
-			this._lbl_email_P1_count.Text = "email_P1_count";
+			this._lbl_email_P1_count.Text = "";
 			this._lbl_email_P1_count.TabIndex = 3;
 			this._pnl_email_P1.Controls.Add(this._lbl_email_P1_count);
 			//
@@ -6388,7 +6388,7 @@ namespace EvviZo
 			this._lbl_email_P1_sent.Location = new Point(8, 54);
 			this._lbl_email_P1_sent.Size = new Size(110, 20);
 			this._lbl_email_P1_sent.Name = "lbl_email_P1_sent";
-			this._lbl_email_P1_sent.Text = "email_P1_sent";
+			this._lbl_email_P1_sent.Text = "";
 			this._lbl_email_P1_sent.TabIndex = 4;
 			this._pnl_email_P1.Controls.Add(this._lbl_email_P1_sent);
 			//
@@ -6397,7 +6397,7 @@ namespace EvviZo
 			this._Label76.Location = new Point(126, 54);
 			this._Label76.Size = new Size(110, 20);
 			this._Label76.Name = "Label76";
-			this._Label76.Text = "Label76";
+			this._Label76.Text = "";
 			this._Label76.TabIndex = 5;
 			this._gbx_dm_email.Controls.Add(this._Label76);
 			//
@@ -6406,7 +6406,7 @@ namespace EvviZo
 			this._Label78.Location = new Point(244, 54);
 			this._Label78.Size = new Size(110, 20);
 			this._Label78.Name = "Label78";
-			this._Label78.Text = "Label78";
+			this._Label78.Text = "";
 			this._Label78.TabIndex = 6;
 			this._gbx_dm_email.Controls.Add(this._Label78);
 			//
@@ -6415,7 +6415,7 @@ namespace EvviZo
 			this._Label74.Location = new Point(362, 54);
 			this._Label74.Size = new Size(110, 20);
 			this._Label74.Name = "Label74";
-			this._Label74.Text = "Label74";
+			this._Label74.Text = "";
 			this._Label74.TabIndex = 7;
 			this._gbx_dm_email.Controls.Add(this._Label74);
 			//
@@ -6425,7 +6425,7 @@ namespace EvviZo
 			this._GroupBox28.Size = new Size(480, 230);
 			this._GroupBox28.AutoSize = false;
 			this._GroupBox28.Name = "GroupBox28";
-			this._GroupBox28.Text = "GroupBox28";
+			this._GroupBox28.Text = "";
 			this._GroupBox28.TabIndex = 4;
 			this._C1DockingTabPage26.Controls.Add(this._GroupBox28);
 			//
@@ -6434,7 +6434,7 @@ namespace EvviZo
 			this._Label98.Location = new Point(8, 24);
 			this._Label98.Size = new Size(110, 20);
 			this._Label98.Name = "Label98";
-			this._Label98.Text = "Label98";
+			this._Label98.Text = "";
 			this._Label98.TabIndex = 0;
 			this._GroupBox28.Controls.Add(this._Label98);
 			//
@@ -6443,7 +6443,7 @@ namespace EvviZo
 			this._lbl_email_P4_unsent.Location = new Point(8, 24);
 			this._lbl_email_P4_unsent.Size = new Size(110, 20);
 			this._lbl_email_P4_unsent.Name = "lbl_email_P4_unsent";
-			this._lbl_email_P4_unsent.Text = "email_P4_unsent";
+			this._lbl_email_P4_unsent.Text = "";
 			this._lbl_email_P4_unsent.TabIndex = 0;
 			this._pnl_email_P4.Controls.Add(this._lbl_email_P4_unsent);
 			//
@@ -6452,7 +6452,7 @@ namespace EvviZo
 			this._lbl_email_P4_count.Location = new Point(126, 24);
 			this._lbl_email_P4_count.Size = new Size(110, 20);
 			this._lbl_email_P4_count.Name = "lbl_email_P4_count";
-			this._lbl_email_P4_count.Text = "email_P4_count";
+			this._lbl_email_P4_count.Text = "";
 			this._lbl_email_P4_count.TabIndex = 1;
 			this._pnl_email_P4.Controls.Add(this._lbl_email_P4_count);
 			//
@@ -6461,7 +6461,7 @@ namespace EvviZo
 			this._lbl_email_P4_sent.Location = new Point(244, 24);
 			this._lbl_email_P4_sent.Size = new Size(110, 20);
 			this._lbl_email_P4_sent.Name = "lbl_email_P4_sent";
-			this._lbl_email_P4_sent.Text = "email_P4_sent";
+			this._lbl_email_P4_sent.Text = "";
 			this._lbl_email_P4_sent.TabIndex = 2;
 			this._pnl_email_P4.Controls.Add(this._lbl_email_P4_sent);
 			//
@@ -6470,7 +6470,7 @@ namespace EvviZo
 			this._Label83.Location = new Point(126, 24);
 			this._Label83.Size = new Size(110, 20);
 			this._Label83.Name = "Label83";
-			this._Label83.Text = "Label83";
+			this._Label83.Text = "";
 			this._Label83.TabIndex = 1;
 			this._GroupBox28.Controls.Add(this._Label83);
 			//
@@ -6479,7 +6479,7 @@ namespace EvviZo
 			this._Label84.Location = new Point(244, 24);
 			this._Label84.Size = new Size(110, 20);
 			this._Label84.Name = "Label84";
-			this._Label84.Text = "Label84";
+			this._Label84.Text = "";
 			this._Label84.TabIndex = 2;
 			this._GroupBox28.Controls.Add(this._Label84);
 			//
@@ -6488,7 +6488,7 @@ namespace EvviZo
 			this._Label88.Location = new Point(362, 24);
 			this._Label88.Size = new Size(110, 20);
 			this._Label88.Name = "Label88";
-			this._Label88.Text = "Label88";
+			this._Label88.Text = "";
 			this._Label88.TabIndex = 3;
 			this._GroupBox28.Controls.Add(this._Label88);
 			//
@@ -6497,7 +6497,7 @@ namespace EvviZo
 			this._lbl_email_P4_title.Location = new Point(362, 24);
 			this._lbl_email_P4_title.Size = new Size(110, 20);
 			this._lbl_email_P4_title.Name = "lbl_email_P4_title";
-			this._lbl_email_P4_title.Text = "email_P4_title";
+			this._lbl_email_P4_title.Text = "";
 			this._lbl_email_P4_title.TabIndex = 3;
 			this._pnl_email_P4.Controls.Add(this._lbl_email_P4_title);
 			//
@@ -6506,7 +6506,7 @@ namespace EvviZo
 			this._lbl_email_P4_regist_date.Location = new Point(8, 54);
 			this._lbl_email_P4_regist_date.Size = new Size(110, 20);
 			this._lbl_email_P4_regist_date.Name = "lbl_email_P4_regist_date";
-			this._lbl_email_P4_regist_date.Text = "email_P4_regist_date";
+			this._lbl_email_P4_regist_date.Text = "";
 			this._lbl_email_P4_regist_date.TabIndex = 4;
 			this._pnl_email_P4.Controls.Add(this._lbl_email_P4_regist_date);
 			//
@@ -6515,7 +6515,7 @@ namespace EvviZo
 			this._Label97.Location = new Point(8, 54);
 			this._Label97.Size = new Size(110, 20);
 			this._Label97.Name = "Label97";
-			this._Label97.Text = "Label97";
+			this._Label97.Text = "";
 			this._Label97.TabIndex = 4;
 			this._GroupBox28.Controls.Add(this._Label97);
 			//
@@ -6543,7 +6543,7 @@ namespace EvviZo
 			this._gbx_email_warn.Size = new Size(480, 230);
 			this._gbx_email_warn.AutoSize = false;
 			this._gbx_email_warn.Name = "gbx_email_warn";
-			this._gbx_email_warn.Text = "email_warn";
+			this._gbx_email_warn.Text = "注意";
 			this._gbx_email_warn.TabIndex = 6;
 			this._pnl_email.Controls.Add(this._gbx_email_warn);
 			//
@@ -6552,7 +6552,7 @@ namespace EvviZo
 			this._Label68.Location = new Point(126, 24);
 			this._Label68.Size = new Size(110, 20);
 			this._Label68.Name = "Label68";
-			this._Label68.Text = "Label68";
+			this._Label68.Text = "";
 			this._Label68.TabIndex = 1;
 			this._gbx_email_warn.Controls.Add(this._Label68);
 			//
@@ -6562,7 +6562,7 @@ namespace EvviZo
 			this._GroupBox31.Size = new Size(480, 230);
 			this._GroupBox31.AutoSize = false;
 			this._GroupBox31.Name = "GroupBox31";
-			this._GroupBox31.Text = "GroupBox31";
+			this._GroupBox31.Text = "出力単位";
 			this._GroupBox31.TabIndex = 5;
 			this._C1DockingTabPage26.Controls.Add(this._GroupBox31);
 			//
@@ -6571,7 +6571,7 @@ namespace EvviZo
 			this._rbtn_list_bypet.Location = new Point(8, 24);
 			this._rbtn_list_bypet.Size = new Size(110, 22);
 			this._rbtn_list_bypet.Name = "rbtn_list_bypet";
-			this._rbtn_list_bypet.Text = "list_bypet";
+			this._rbtn_list_bypet.Text = "動物ごと";
 			this._rbtn_list_bypet.TabIndex = 0;
 			this._GroupBox31.Controls.Add(this._rbtn_list_bypet);
 			//
@@ -6580,7 +6580,7 @@ namespace EvviZo
 			this._rbtn_list_bycust.Location = new Point(126, 24);
 			this._rbtn_list_bycust.Size = new Size(110, 22);
 			this._rbtn_list_bycust.Name = "rbtn_list_bycust";
-			this._rbtn_list_bycust.Text = "list_bycust";
+			this._rbtn_list_bycust.Text = "飼主ごと";
 			this._rbtn_list_bycust.TabIndex = 1;
 			this._GroupBox31.Controls.Add(this._rbtn_list_bycust);
 			//
@@ -6589,7 +6589,7 @@ namespace EvviZo
 			this._cbx_list_pet_adopt.Location = new Point(244, 24);
 			this._cbx_list_pet_adopt.Size = new Size(110, 22);
 			this._cbx_list_pet_adopt.Name = "cbx_list_pet_adopt";
-			this._cbx_list_pet_adopt.Text = "list_pet_adopt";
+			this._cbx_list_pet_adopt.Text = "譲渡";
 			this._cbx_list_pet_adopt.TabIndex = 2;
 			this._GroupBox31.Controls.Add(this._cbx_list_pet_adopt);
 			//
@@ -6598,7 +6598,7 @@ namespace EvviZo
 			this._cbx_kyokenissue_alive_only.Location = new Point(362, 24);
 			this._cbx_kyokenissue_alive_only.Size = new Size(110, 22);
 			this._cbx_kyokenissue_alive_only.Name = "cbx_kyokenissue_alive_only";
-			this._cbx_kyokenissue_alive_only.Text = "kyokenissue_alive_only";
+			this._cbx_kyokenissue_alive_only.Text = "生存のみ";
 			this._cbx_kyokenissue_alive_only.TabIndex = 3;
 			this._GroupBox31.Controls.Add(this._cbx_kyokenissue_alive_only);
 			//
@@ -6607,7 +6607,7 @@ namespace EvviZo
 			this._activeButton.Location = new Point(8, 54);
 			this._activeButton.Size = new Size(110, 28);
 			this._activeButton.Name = "activeButton";
-			this._activeButton.Text = "activeButton";
+			this._activeButton.Text = "";
 			this._activeButton.TabIndex = 4;
 			this._activeButton.UseVisualStyleBackColor = true;
 			this._GroupBox31.Controls.Add(this._activeButton);
@@ -6617,7 +6617,7 @@ namespace EvviZo
 			this._activeLabel.Location = new Point(126, 54);
 			this._activeLabel.Size = new Size(110, 20);
 			this._activeLabel.Name = "activeLabel";
-			this._activeLabel.Text = "activeLabel";
+			this._activeLabel.Text = "";
 			this._activeLabel.TabIndex = 5;
 			this._GroupBox31.Controls.Add(this._activeLabel);
 			//
@@ -6644,7 +6644,7 @@ namespace EvviZo
 			this.ClientSize = new Size(1024, 740);
 			this.FormBorderStyle = FormBorderStyle.None;
 			this.Name = "FormDM";
-			this.Text = "FormDM";
+			this.Text = "DM";
 			this.ResumeLayout(false);
 		}
 

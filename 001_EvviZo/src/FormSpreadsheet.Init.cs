@@ -556,7 +556,7 @@ namespace EvviZo
 			this.btn_execlude_sales.Location = new System.Drawing.Point(120, 12);
 			this.btn_execlude_sales.Name = "btn_execlude_sales";
 			this.btn_execlude_sales.Size = new System.Drawing.Size(100, 30);
-			this.btn_execlude_sales.Text = "execlude sales";
+			this.btn_execlude_sales.Text = "売上除外";
 			//
 			// catab_daymonthyear
 			//
@@ -614,14 +614,14 @@ namespace EvviZo
 			this.Label1.Location = new System.Drawing.Point(860, 758);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
-			this.Label1.Text = "Label1";
+			this.Label1.Text = "";
 			//
 			// Label21
 			//
 			this.Label21.Location = new System.Drawing.Point(968, 758);
 			this.Label21.Name = "Label21";
 			this.Label21.Size = new System.Drawing.Size(100, 20);
-			this.Label21.Text = "Label21";
+			this.Label21.Text = "";
 			//
 			// cbbx_attending
 			//
@@ -634,7 +634,7 @@ namespace EvviZo
 			this.Label5.Location = new System.Drawing.Point(12, 966);
 			this.Label5.Name = "Label5";
 			this.Label5.Size = new System.Drawing.Size(100, 20);
-			this.Label5.Text = "Label5";
+			this.Label5.Text = "";
 			//
 			// Panel2
 			//
@@ -653,28 +653,28 @@ namespace EvviZo
 			this.line_kind_2.Location = new System.Drawing.Point(736, 966);
 			this.line_kind_2.Name = "line_kind_2";
 			this.line_kind_2.Size = new System.Drawing.Size(100, 20);
-			this.line_kind_2.Text = "line kind 2";
+			this.line_kind_2.Text = "";
 			//
 			// line_kind_1
 			//
 			this.line_kind_1.Location = new System.Drawing.Point(844, 966);
 			this.line_kind_1.Name = "line_kind_1";
 			this.line_kind_1.Size = new System.Drawing.Size(100, 20);
-			this.line_kind_1.Text = "line kind 1";
+			this.line_kind_1.Text = "";
 			//
 			// line_categories_1
 			//
 			this.line_categories_1.Location = new System.Drawing.Point(952, 966);
 			this.line_categories_1.Name = "line_categories_1";
 			this.line_categories_1.Size = new System.Drawing.Size(100, 20);
-			this.line_categories_1.Text = "line categories 1";
+			this.line_categories_1.Text = "";
 			//
 			// line_categories_2
 			//
 			this.line_categories_2.Location = new System.Drawing.Point(1060, 966);
 			this.line_categories_2.Name = "line_categories_2";
 			this.line_categories_2.Size = new System.Drawing.Size(100, 20);
-			this.line_categories_2.Text = "line categories 2";
+			this.line_categories_2.Text = "";
 			//
 			// Panel4
 			//
@@ -693,119 +693,119 @@ namespace EvviZo
 			this.Label2.Location = new System.Drawing.Point(628, 1174);
 			this.Label2.Name = "Label2";
 			this.Label2.Size = new System.Drawing.Size(100, 20);
-			this.Label2.Text = "Label2";
+			this.Label2.Text = "～";
 			//
 			// Label3
 			//
 			this.Label3.Location = new System.Drawing.Point(736, 1174);
 			this.Label3.Name = "Label3";
 			this.Label3.Size = new System.Drawing.Size(100, 20);
-			this.Label3.Text = "Label3";
+			this.Label3.Text = "";
 			//
 			// Label4
 			//
 			this.Label4.Location = new System.Drawing.Point(844, 1174);
 			this.Label4.Name = "Label4";
 			this.Label4.Size = new System.Drawing.Size(100, 20);
-			this.Label4.Text = "Label4";
+			this.Label4.Text = "";
 			//
 			// GroupBox2
 			//
 			this.GroupBox2.Location = new System.Drawing.Point(952, 1174);
 			this.GroupBox2.Name = "GroupBox2";
 			this.GroupBox2.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox2.Text = "GroupBox2";
+			this.GroupBox2.Text = "";
 			//
 			// GroupBox1
 			//
 			this.GroupBox1.Location = new System.Drawing.Point(12, 1382);
 			this.GroupBox1.Name = "GroupBox1";
 			this.GroupBox1.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox1.Text = "GroupBox1";
+			this.GroupBox1.Text = "";
 			//
 			// Label6
 			//
 			this.Label6.Location = new System.Drawing.Point(320, 1382);
 			this.Label6.Name = "Label6";
 			this.Label6.Size = new System.Drawing.Size(100, 20);
-			this.Label6.Text = "Label6";
+			this.Label6.Text = "";
 			//
 			// Label7
 			//
 			this.Label7.Location = new System.Drawing.Point(428, 1382);
 			this.Label7.Name = "Label7";
 			this.Label7.Size = new System.Drawing.Size(100, 20);
-			this.Label7.Text = "Label7";
+			this.Label7.Text = "";
 			//
 			// GroupBox4
 			//
 			this.GroupBox4.Location = new System.Drawing.Point(536, 1382);
 			this.GroupBox4.Name = "GroupBox4";
 			this.GroupBox4.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox4.Text = "GroupBox4";
+			this.GroupBox4.Text = "";
 			//
 			// Label8
 			//
 			this.Label8.Location = new System.Drawing.Point(844, 1382);
 			this.Label8.Name = "Label8";
 			this.Label8.Size = new System.Drawing.Size(100, 20);
-			this.Label8.Text = "Label8";
+			this.Label8.Text = "";
 			//
 			// Label9
 			//
 			this.Label9.Location = new System.Drawing.Point(952, 1382);
 			this.Label9.Name = "Label9";
 			this.Label9.Size = new System.Drawing.Size(100, 20);
-			this.Label9.Text = "Label9";
+			this.Label9.Text = "";
 			//
 			// Label10
 			//
 			this.Label10.Location = new System.Drawing.Point(1060, 1382);
 			this.Label10.Name = "Label10";
 			this.Label10.Size = new System.Drawing.Size(100, 20);
-			this.Label10.Text = "Label10";
+			this.Label10.Text = "";
 			//
 			// GroupBox3
 			//
 			this.GroupBox3.Location = new System.Drawing.Point(12, 1540);
 			this.GroupBox3.Name = "GroupBox3";
 			this.GroupBox3.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox3.Text = "GroupBox3";
+			this.GroupBox3.Text = "";
 			//
 			// Label11
 			//
 			this.Label11.Location = new System.Drawing.Point(320, 1540);
 			this.Label11.Name = "Label11";
 			this.Label11.Size = new System.Drawing.Size(100, 20);
-			this.Label11.Text = "Label11";
+			this.Label11.Text = "";
 			//
 			// GroupBox5
 			//
 			this.GroupBox5.Location = new System.Drawing.Point(428, 1540);
 			this.GroupBox5.Name = "GroupBox5";
 			this.GroupBox5.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox5.Text = "GroupBox5";
+			this.GroupBox5.Text = "";
 			//
 			// GroupBox6
 			//
 			this.GroupBox6.Location = new System.Drawing.Point(736, 1540);
 			this.GroupBox6.Name = "GroupBox6";
 			this.GroupBox6.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox6.Text = "GroupBox6";
+			this.GroupBox6.Text = "";
 			//
 			// Label13
 			//
 			this.Label13.Location = new System.Drawing.Point(1044, 1540);
 			this.Label13.Name = "Label13";
 			this.Label13.Size = new System.Drawing.Size(100, 20);
-			this.Label13.Text = "Label13";
+			this.Label13.Text = "";
 			//
 			// GroupBox7
 			//
 			this.GroupBox7.Location = new System.Drawing.Point(12, 1698);
 			this.GroupBox7.Name = "GroupBox7";
 			this.GroupBox7.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox7.Text = "GroupBox7";
+			this.GroupBox7.Text = "";
 			//
 			// btn_unpaid
 			//
@@ -819,28 +819,28 @@ namespace EvviZo
 			this.Label12.Location = new System.Drawing.Point(428, 1698);
 			this.Label12.Name = "Label12";
 			this.Label12.Size = new System.Drawing.Size(100, 20);
-			this.Label12.Text = "Label12";
+			this.Label12.Text = "まで";
 			//
 			// GroupBox8
 			//
 			this.GroupBox8.Location = new System.Drawing.Point(536, 1698);
 			this.GroupBox8.Name = "GroupBox8";
 			this.GroupBox8.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox8.Text = "GroupBox8";
+			this.GroupBox8.Text = "";
 			//
 			// Label34
 			//
 			this.Label34.Location = new System.Drawing.Point(844, 1698);
 			this.Label34.Name = "Label34";
 			this.Label34.Size = new System.Drawing.Size(100, 20);
-			this.Label34.Text = "Label34";
+			this.Label34.Text = "";
 			//
 			// Label14
 			//
 			this.Label14.Location = new System.Drawing.Point(952, 1698);
 			this.Label14.Name = "Label14";
 			this.Label14.Size = new System.Drawing.Size(100, 20);
-			this.Label14.Text = "Label14";
+			this.Label14.Text = "";
 			//
 			// PanelEx1
 			//
@@ -853,7 +853,7 @@ namespace EvviZo
 			this.lbl_progress_count.Location = new System.Drawing.Point(320, 1856);
 			this.lbl_progress_count.Name = "lbl_progress_count";
 			this.lbl_progress_count.Size = new System.Drawing.Size(100, 20);
-			this.lbl_progress_count.Text = "progress count";
+			this.lbl_progress_count.Text = "";
 			//
 			// progbar_load
 			//
@@ -872,7 +872,7 @@ namespace EvviZo
 			this.Label15.Location = new System.Drawing.Point(1044, 1856);
 			this.Label15.Name = "Label15";
 			this.Label15.Size = new System.Drawing.Size(100, 20);
-			this.Label15.Text = "Label15";
+			this.Label15.Text = "";
 			//
 			// pnl_cust_no
 			//
@@ -885,21 +885,21 @@ namespace EvviZo
 			this.btn_disp_opt.Location = new System.Drawing.Point(320, 2064);
 			this.btn_disp_opt.Name = "btn_disp_opt";
 			this.btn_disp_opt.Size = new System.Drawing.Size(100, 30);
-			this.btn_disp_opt.Text = "disp opt";
+			this.btn_disp_opt.Text = "表示設定";
 			//
 			// lbl_disp_opt
 			//
 			this.lbl_disp_opt.Location = new System.Drawing.Point(428, 2064);
 			this.lbl_disp_opt.Name = "lbl_disp_opt";
 			this.lbl_disp_opt.Size = new System.Drawing.Size(100, 20);
-			this.lbl_disp_opt.Text = "disp opt";
+			this.lbl_disp_opt.Text = "";
 			//
 			// lbl_exclude_msg
 			//
 			this.lbl_exclude_msg.Location = new System.Drawing.Point(536, 2064);
 			this.lbl_exclude_msg.Name = "lbl_exclude_msg";
 			this.lbl_exclude_msg.Size = new System.Drawing.Size(100, 20);
-			this.lbl_exclude_msg.Text = "exclude msg";
+			this.lbl_exclude_msg.Text = "除外した売上を表示しています";
 			//
 			// btn_back
 			//
@@ -913,28 +913,28 @@ namespace EvviZo
 			this.btn_dummy.Location = new System.Drawing.Point(752, 2064);
 			this.btn_dummy.Name = "btn_dummy";
 			this.btn_dummy.Size = new System.Drawing.Size(100, 30);
-			this.btn_dummy.Text = "dummy";
+			this.btn_dummy.Text = "";
 			//
 			// Label16
 			//
 			this.Label16.Location = new System.Drawing.Point(860, 2064);
 			this.Label16.Name = "Label16";
 			this.Label16.Size = new System.Drawing.Size(100, 20);
-			this.Label16.Text = "Label16";
+			this.Label16.Text = "";
 			//
 			// Label17
 			//
 			this.Label17.Location = new System.Drawing.Point(968, 2064);
 			this.Label17.Name = "Label17";
 			this.Label17.Size = new System.Drawing.Size(100, 20);
-			this.Label17.Text = "Label17";
+			this.Label17.Text = "";
 			//
 			// Label18
 			//
 			this.Label18.Location = new System.Drawing.Point(1076, 2064);
 			this.Label18.Name = "Label18";
 			this.Label18.Size = new System.Drawing.Size(100, 20);
-			this.Label18.Text = "Label18";
+			this.Label18.Text = "";
 			//
 			// Panel6
 			//
@@ -959,35 +959,35 @@ namespace EvviZo
 			this.GroupBox9.Location = new System.Drawing.Point(936, 2272);
 			this.GroupBox9.Name = "GroupBox9";
 			this.GroupBox9.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox9.Text = "GroupBox9";
+			this.GroupBox9.Text = "";
 			//
 			// Label19
 			//
 			this.Label19.Location = new System.Drawing.Point(12, 2480);
 			this.Label19.Name = "Label19";
 			this.Label19.Size = new System.Drawing.Size(100, 20);
-			this.Label19.Text = "Label19";
+			this.Label19.Text = "";
 			//
 			// rbtn_fileoutput_xls
 			//
 			this.rbtn_fileoutput_xls.Location = new System.Drawing.Point(120, 2480);
 			this.rbtn_fileoutput_xls.Name = "rbtn_fileoutput_xls";
 			this.rbtn_fileoutput_xls.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_fileoutput_xls.Text = "fileoutput xls";
+			this.rbtn_fileoutput_xls.Text = "Excel";
 			//
 			// rbtn_fileoutput_csv
 			//
 			this.rbtn_fileoutput_csv.Location = new System.Drawing.Point(268, 2480);
 			this.rbtn_fileoutput_csv.Name = "rbtn_fileoutput_csv";
 			this.rbtn_fileoutput_csv.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_fileoutput_csv.Text = "fileoutput csv";
+			this.rbtn_fileoutput_csv.Text = "CSV";
 			//
 			// btn_output_file
 			//
 			this.btn_output_file.Location = new System.Drawing.Point(416, 2480);
 			this.btn_output_file.Name = "btn_output_file";
 			this.btn_output_file.Size = new System.Drawing.Size(100, 30);
-			this.btn_output_file.Text = "output file";
+			this.btn_output_file.Text = "ファイル出力";
 			//
 			// pnl_spread1
 			//
@@ -1000,14 +1000,14 @@ namespace EvviZo
 			this.Label20.Location = new System.Drawing.Point(832, 2480);
 			this.Label20.Name = "Label20";
 			this.Label20.Size = new System.Drawing.Size(100, 20);
-			this.Label20.Text = "Label20";
+			this.Label20.Text = "";
 			//
 			// Label22
 			//
 			this.Label22.Location = new System.Drawing.Point(940, 2480);
 			this.Label22.Name = "Label22";
 			this.Label22.Size = new System.Drawing.Size(100, 20);
-			this.Label22.Text = "Label22";
+			this.Label22.Text = "";
 			//
 			// pnl_DEBUG_multi_clinic
 			//
@@ -1020,49 +1020,49 @@ namespace EvviZo
 			this.Label30.Location = new System.Drawing.Point(320, 2688);
 			this.Label30.Name = "Label30";
 			this.Label30.Size = new System.Drawing.Size(100, 20);
-			this.Label30.Text = "Label30";
+			this.Label30.Text = "";
 			//
 			// lbl_multi_clinic_no_anicom
 			//
 			this.lbl_multi_clinic_no_anicom.Location = new System.Drawing.Point(428, 2688);
 			this.lbl_multi_clinic_no_anicom.Name = "lbl_multi_clinic_no_anicom";
 			this.lbl_multi_clinic_no_anicom.Size = new System.Drawing.Size(100, 20);
-			this.lbl_multi_clinic_no_anicom.Text = "multi clinic no anicom";
+			this.lbl_multi_clinic_no_anicom.Text = "";
 			//
 			// cbx_DEBUG_multi_clinic
 			//
 			this.cbx_DEBUG_multi_clinic.Location = new System.Drawing.Point(536, 2688);
 			this.cbx_DEBUG_multi_clinic.Name = "cbx_DEBUG_multi_clinic";
 			this.cbx_DEBUG_multi_clinic.Size = new System.Drawing.Size(140, 22);
-			this.cbx_DEBUG_multi_clinic.Text = "DEBUG multi clinic";
+			this.cbx_DEBUG_multi_clinic.Text = "";
 			//
 			// Label28
 			//
 			this.Label28.Location = new System.Drawing.Point(684, 2688);
 			this.Label28.Name = "Label28";
 			this.Label28.Size = new System.Drawing.Size(100, 20);
-			this.Label28.Text = "Label28";
+			this.Label28.Text = "";
 			//
 			// Label29
 			//
 			this.Label29.Location = new System.Drawing.Point(792, 2688);
 			this.Label29.Name = "Label29";
 			this.Label29.Size = new System.Drawing.Size(100, 20);
-			this.Label29.Text = "Label29";
+			this.Label29.Text = "";
 			//
 			// GroupBox11
 			//
 			this.GroupBox11.Location = new System.Drawing.Point(900, 2688);
 			this.GroupBox11.Name = "GroupBox11";
 			this.GroupBox11.Size = new System.Drawing.Size(300, 150);
-			this.GroupBox11.Text = "GroupBox11";
+			this.GroupBox11.Text = "";
 			//
 			// Label31
 			//
 			this.Label31.Location = new System.Drawing.Point(12, 2896);
 			this.Label31.Name = "Label31";
 			this.Label31.Size = new System.Drawing.Size(100, 20);
-			this.Label31.Text = "Label31";
+			this.Label31.Text = "まで";
 			//
 			// C1DockingTabPage3
 			//
@@ -1164,14 +1164,14 @@ namespace EvviZo
 			this.btn_sales_byyear_etc.Location = new System.Drawing.Point(12, 12);
 			this.btn_sales_byyear_etc.Name = "btn_sales_byyear_etc";
 			this.btn_sales_byyear_etc.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_byyear_etc.Text = "sales byyear etc";
+			this.btn_sales_byyear_etc.Text = "その他集計";
 			//
 			// btn_sales_byyear_total
 			//
 			this.btn_sales_byyear_total.Location = new System.Drawing.Point(120, 12);
 			this.btn_sales_byyear_total.Name = "btn_sales_byyear_total";
 			this.btn_sales_byyear_total.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_byyear_total.Text = "sales byyear total";
+			this.btn_sales_byyear_total.Text = "合計";
 			//
 			// tbx_date_byyear_beginmonth
 			//
@@ -1190,7 +1190,7 @@ namespace EvviZo
 			this.lbl_date_byyear_endmonth.Location = new System.Drawing.Point(424, 12);
 			this.lbl_date_byyear_endmonth.Name = "lbl_date_byyear_endmonth";
 			this.lbl_date_byyear_endmonth.Size = new System.Drawing.Size(100, 20);
-			this.lbl_date_byyear_endmonth.Text = "date byyear endmonth";
+			this.lbl_date_byyear_endmonth.Text = "";
 			//
 			// pnl_sales_byyear_total
 			//
@@ -1223,35 +1223,35 @@ namespace EvviZo
 			this.rbtn_graphdata_wosales.Location = new System.Drawing.Point(12, 728);
 			this.rbtn_graphdata_wosales.Name = "rbtn_graphdata_wosales";
 			this.rbtn_graphdata_wosales.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdata_wosales.Text = "graphdata wosales";
+			this.rbtn_graphdata_wosales.Text = "売上外";
 			//
 			// rbtn_graphdata_sales
 			//
 			this.rbtn_graphdata_sales.Location = new System.Drawing.Point(160, 728);
 			this.rbtn_graphdata_sales.Name = "rbtn_graphdata_sales";
 			this.rbtn_graphdata_sales.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdata_sales.Text = "graphdata sales";
+			this.rbtn_graphdata_sales.Text = "売上";
 			//
 			// rbtn_graphdata_sales_and_wosales
 			//
 			this.rbtn_graphdata_sales_and_wosales.Location = new System.Drawing.Point(308, 728);
 			this.rbtn_graphdata_sales_and_wosales.Name = "rbtn_graphdata_sales_and_wosales";
 			this.rbtn_graphdata_sales_and_wosales.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdata_sales_and_wosales.Text = "graphdata sales and wosales";
+			this.rbtn_graphdata_sales_and_wosales.Text = "売上＋売上外";
 			//
 			// rbtn_graphtype_xyplot
 			//
 			this.rbtn_graphtype_xyplot.Location = new System.Drawing.Point(456, 728);
 			this.rbtn_graphtype_xyplot.Name = "rbtn_graphtype_xyplot";
 			this.rbtn_graphtype_xyplot.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphtype_xyplot.Text = "graphtype xyplot";
+			this.rbtn_graphtype_xyplot.Text = "折れ線グラフ";
 			//
 			// rbtn_graphtype_bar
 			//
 			this.rbtn_graphtype_bar.Location = new System.Drawing.Point(604, 728);
 			this.rbtn_graphtype_bar.Name = "rbtn_graphtype_bar";
 			this.rbtn_graphtype_bar.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphtype_bar.Text = "graphtype bar";
+			this.rbtn_graphtype_bar.Text = "棒グラフ";
 			//
 			// pnl_graph_range
 			//
@@ -1264,35 +1264,35 @@ namespace EvviZo
 			this.rbtn_graphdata_ins.Location = new System.Drawing.Point(1060, 728);
 			this.rbtn_graphdata_ins.Name = "rbtn_graphdata_ins";
 			this.rbtn_graphdata_ins.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdata_ins.Text = "graphdata ins";
+			this.rbtn_graphdata_ins.Text = "保険";
 			//
 			// rbtn_graphdata_pay_and_ins
 			//
 			this.rbtn_graphdata_pay_and_ins.Location = new System.Drawing.Point(12, 936);
 			this.rbtn_graphdata_pay_and_ins.Name = "rbtn_graphdata_pay_and_ins";
 			this.rbtn_graphdata_pay_and_ins.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdata_pay_and_ins.Text = "graphdata pay and ins";
+			this.rbtn_graphdata_pay_and_ins.Text = "支払＋保険";
 			//
 			// rbtn_graphdata_pay
 			//
 			this.rbtn_graphdata_pay.Location = new System.Drawing.Point(160, 936);
 			this.rbtn_graphdata_pay.Name = "rbtn_graphdata_pay";
 			this.rbtn_graphdata_pay.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdata_pay.Text = "graphdata pay";
+			this.rbtn_graphdata_pay.Text = "支払";
 			//
 			// rbtn_graphdatatype_pay_or_ins
 			//
 			this.rbtn_graphdatatype_pay_or_ins.Location = new System.Drawing.Point(308, 936);
 			this.rbtn_graphdatatype_pay_or_ins.Name = "rbtn_graphdatatype_pay_or_ins";
 			this.rbtn_graphdatatype_pay_or_ins.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdatatype_pay_or_ins.Text = "graphdatatype pay or ins";
+			this.rbtn_graphdatatype_pay_or_ins.Text = "支払・保険";
 			//
 			// rbtn_graphdatatype_sales_or_wosales
 			//
 			this.rbtn_graphdatatype_sales_or_wosales.Location = new System.Drawing.Point(456, 936);
 			this.rbtn_graphdatatype_sales_or_wosales.Name = "rbtn_graphdatatype_sales_or_wosales";
 			this.rbtn_graphdatatype_sales_or_wosales.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_graphdatatype_sales_or_wosales.Text = "graphdatatype sales or wosales";
+			this.rbtn_graphdatatype_sales_or_wosales.Text = "売上・売上外";
 			//
 			// pnl_graphdatatype_sales_or_wosales
 			//
@@ -1320,7 +1320,7 @@ namespace EvviZo
 			this.lbl_date_byyear_etc_rangemonth.Location = new System.Drawing.Point(620, 1144);
 			this.lbl_date_byyear_etc_rangemonth.Name = "lbl_date_byyear_etc_rangemonth";
 			this.lbl_date_byyear_etc_rangemonth.Size = new System.Drawing.Size(100, 20);
-			this.lbl_date_byyear_etc_rangemonth.Text = "date byyear etc rangemonth";
+			this.lbl_date_byyear_etc_rangemonth.Text = "期間";
 			//
 			// pnl_date_byyear_etc_rangemonth_val
 			//
@@ -1339,21 +1339,21 @@ namespace EvviZo
 			this.gbx_sales_byyear_bycust_disporder.Location = new System.Drawing.Point(12, 1652);
 			this.gbx_sales_byyear_bycust_disporder.Name = "gbx_sales_byyear_bycust_disporder";
 			this.gbx_sales_byyear_bycust_disporder.Size = new System.Drawing.Size(300, 150);
-			this.gbx_sales_byyear_bycust_disporder.Text = "sales byyear bycust disporder";
+			this.gbx_sales_byyear_bycust_disporder.Text = "表示順";
 			//
 			// rbtn_byyear_bycust_disporder_count
 			//
 			this.rbtn_byyear_bycust_disporder_count.Location = new System.Drawing.Point(320, 1652);
 			this.rbtn_byyear_bycust_disporder_count.Name = "rbtn_byyear_bycust_disporder_count";
 			this.rbtn_byyear_bycust_disporder_count.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_byyear_bycust_disporder_count.Text = "byyear bycust disporder count";
+			this.rbtn_byyear_bycust_disporder_count.Text = "件数順";
 			//
 			// rbtn_byyear_bycust_disporder_amount
 			//
 			this.rbtn_byyear_bycust_disporder_amount.Location = new System.Drawing.Point(468, 1652);
 			this.rbtn_byyear_bycust_disporder_amount.Name = "rbtn_byyear_bycust_disporder_amount";
 			this.rbtn_byyear_bycust_disporder_amount.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_byyear_bycust_disporder_amount.Text = "byyear bycust disporder amount";
+			this.rbtn_byyear_bycust_disporder_amount.Text = "金額順";
 			//
 			// pnl_sales_byyear_etc_rangemonth
 			//
@@ -1366,42 +1366,42 @@ namespace EvviZo
 			this.rbtn_byyear_bykind_disporder_count.Location = new System.Drawing.Point(924, 1652);
 			this.rbtn_byyear_bykind_disporder_count.Name = "rbtn_byyear_bykind_disporder_count";
 			this.rbtn_byyear_bykind_disporder_count.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_byyear_bykind_disporder_count.Text = "byyear bykind disporder count";
+			this.rbtn_byyear_bykind_disporder_count.Text = "件数順";
 			//
 			// rbtn_byyear_bykind_disporder_amount
 			//
 			this.rbtn_byyear_bykind_disporder_amount.Location = new System.Drawing.Point(1072, 1652);
 			this.rbtn_byyear_bykind_disporder_amount.Name = "rbtn_byyear_bykind_disporder_amount";
 			this.rbtn_byyear_bykind_disporder_amount.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_byyear_bykind_disporder_amount.Text = "byyear bykind disporder amount";
+			this.rbtn_byyear_bykind_disporder_amount.Text = "金額順";
 			//
 			// rbtn_byyear_byconsult_disporder_consultno
 			//
 			this.rbtn_byyear_byconsult_disporder_consultno.Location = new System.Drawing.Point(12, 1860);
 			this.rbtn_byyear_byconsult_disporder_consultno.Name = "rbtn_byyear_byconsult_disporder_consultno";
 			this.rbtn_byyear_byconsult_disporder_consultno.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_byyear_byconsult_disporder_consultno.Text = "byyear byconsult disporder consultno";
+			this.rbtn_byyear_byconsult_disporder_consultno.Text = "診療番号順";
 			//
 			// rbtn_byyear_byconsult_disporder_amount
 			//
 			this.rbtn_byyear_byconsult_disporder_amount.Location = new System.Drawing.Point(160, 1860);
 			this.rbtn_byyear_byconsult_disporder_amount.Name = "rbtn_byyear_byconsult_disporder_amount";
 			this.rbtn_byyear_byconsult_disporder_amount.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_byyear_byconsult_disporder_amount.Text = "byyear byconsult disporder amount";
+			this.rbtn_byyear_byconsult_disporder_amount.Text = "金額順";
 			//
 			// cbx_sales_byyear_bycust_reflect_discount
 			//
 			this.cbx_sales_byyear_bycust_reflect_discount.Location = new System.Drawing.Point(308, 1860);
 			this.cbx_sales_byyear_bycust_reflect_discount.Name = "cbx_sales_byyear_bycust_reflect_discount";
 			this.cbx_sales_byyear_bycust_reflect_discount.Size = new System.Drawing.Size(140, 22);
-			this.cbx_sales_byyear_bycust_reflect_discount.Text = "sales byyear bycust reflect discount";
+			this.cbx_sales_byyear_bycust_reflect_discount.Text = "値引きを反映";
 			//
 			// cbx_byyear_bykind_reflect_discount
 			//
 			this.cbx_byyear_bykind_reflect_discount.Location = new System.Drawing.Point(456, 1860);
 			this.cbx_byyear_bykind_reflect_discount.Name = "cbx_byyear_bykind_reflect_discount";
 			this.cbx_byyear_bykind_reflect_discount.Size = new System.Drawing.Size(140, 22);
-			this.cbx_byyear_bykind_reflect_discount.Text = "byyear bykind reflect discount";
+			this.cbx_byyear_bykind_reflect_discount.Text = "値引きを反映";
 			//
 			// tbx_byyear_bycust_prt_range
 			//
@@ -1509,14 +1509,14 @@ namespace EvviZo
 			this.btn_sales_bymonth_bykind.Location = new System.Drawing.Point(12, 12);
 			this.btn_sales_bymonth_bykind.Name = "btn_sales_bymonth_bykind";
 			this.btn_sales_bymonth_bykind.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_bymonth_bykind.Text = "sales bymonth bykind";
+			this.btn_sales_bymonth_bykind.Text = "種類別";
 			//
 			// btn_sales_bymonth_total
 			//
 			this.btn_sales_bymonth_total.Location = new System.Drawing.Point(120, 12);
 			this.btn_sales_bymonth_total.Name = "btn_sales_bymonth_total";
 			this.btn_sales_bymonth_total.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_bymonth_total.Text = "sales bymonth total";
+			this.btn_sales_bymonth_total.Text = "合計";
 			//
 			// pnl_sales_bymonth
 			//
@@ -1568,14 +1568,14 @@ namespace EvviZo
 			this.btn_sales_bymonth_nextpage.Location = new System.Drawing.Point(12, 936);
 			this.btn_sales_bymonth_nextpage.Name = "btn_sales_bymonth_nextpage";
 			this.btn_sales_bymonth_nextpage.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_bymonth_nextpage.Text = "sales bymonth nextpage";
+			this.btn_sales_bymonth_nextpage.Text = "翌月";
 			//
 			// btn_sales_bymonth_prevpage
 			//
 			this.btn_sales_bymonth_prevpage.Location = new System.Drawing.Point(120, 936);
 			this.btn_sales_bymonth_prevpage.Name = "btn_sales_bymonth_prevpage";
 			this.btn_sales_bymonth_prevpage.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_bymonth_prevpage.Text = "sales bymonth prevpage";
+			this.btn_sales_bymonth_prevpage.Text = "前月";
 			//
 			// c1tabpage_bymonth1
 			//
@@ -1655,14 +1655,14 @@ namespace EvviZo
 			this.btn_sales_byday_detail.Location = new System.Drawing.Point(12, 370);
 			this.btn_sales_byday_detail.Name = "btn_sales_byday_detail";
 			this.btn_sales_byday_detail.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_byday_detail.Text = "sales byday detail";
+			this.btn_sales_byday_detail.Text = "明細";
 			//
 			// btn_sales_byday
 			//
 			this.btn_sales_byday.Location = new System.Drawing.Point(120, 370);
 			this.btn_sales_byday.Name = "btn_sales_byday";
 			this.btn_sales_byday.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_byday.Text = "sales byday";
+			this.btn_sales_byday.Text = "日計";
 			//
 			// pnl_sales_byday_detail
 			//
@@ -1676,7 +1676,7 @@ namespace EvviZo
 			this.btn_sales_byday_bycust.Location = new System.Drawing.Point(836, 370);
 			this.btn_sales_byday_bycust.Name = "btn_sales_byday_bycust";
 			this.btn_sales_byday_bycust.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_byday_bycust.Text = "sales byday bycust";
+			this.btn_sales_byday_bycust.Text = "飼主別";
 			//
 			// pnl_cust_no_byday
 			//
@@ -1713,7 +1713,7 @@ namespace EvviZo
 			this.btn_date_byday.Location = new System.Drawing.Point(320, 784);
 			this.btn_date_byday.Name = "btn_date_byday";
 			this.btn_date_byday.Size = new System.Drawing.Size(100, 30);
-			this.btn_date_byday.Text = "date byday";
+			this.btn_date_byday.Text = "カレンダー";
 			//
 			// tbx_date_byday
 			//
@@ -1726,35 +1726,35 @@ namespace EvviZo
 			this.btn_date_byday_nextday.Location = new System.Drawing.Point(556, 784);
 			this.btn_date_byday_nextday.Name = "btn_date_byday_nextday";
 			this.btn_date_byday_nextday.Size = new System.Drawing.Size(100, 30);
-			this.btn_date_byday_nextday.Text = "date byday nextday";
+			this.btn_date_byday_nextday.Text = "翌日";
 			//
 			// btn_date_byday_prevday
 			//
 			this.btn_date_byday_prevday.Location = new System.Drawing.Point(664, 784);
 			this.btn_date_byday_prevday.Name = "btn_date_byday_prevday";
 			this.btn_date_byday_prevday.Size = new System.Drawing.Size(100, 30);
-			this.btn_date_byday_prevday.Text = "date byday prevday";
+			this.btn_date_byday_prevday.Text = "前日";
 			//
 			// btn_date_byday_today
 			//
 			this.btn_date_byday_today.Location = new System.Drawing.Point(772, 784);
 			this.btn_date_byday_today.Name = "btn_date_byday_today";
 			this.btn_date_byday_today.Size = new System.Drawing.Size(100, 30);
-			this.btn_date_byday_today.Text = "date byday today";
+			this.btn_date_byday_today.Text = "今日";
 			//
 			// cbx_sales_byday_disp_old_sales
 			//
 			this.cbx_sales_byday_disp_old_sales.Location = new System.Drawing.Point(880, 784);
 			this.cbx_sales_byday_disp_old_sales.Name = "cbx_sales_byday_disp_old_sales";
 			this.cbx_sales_byday_disp_old_sales.Size = new System.Drawing.Size(140, 22);
-			this.cbx_sales_byday_disp_old_sales.Text = "sales byday disp old sales";
+			this.cbx_sales_byday_disp_old_sales.Text = "過去の売上を表示";
 			//
 			// btn_sales_byday_chg_cust_no
 			//
 			this.btn_sales_byday_chg_cust_no.Location = new System.Drawing.Point(1028, 784);
 			this.btn_sales_byday_chg_cust_no.Name = "btn_sales_byday_chg_cust_no";
 			this.btn_sales_byday_chg_cust_no.Size = new System.Drawing.Size(100, 30);
-			this.btn_sales_byday_chg_cust_no.Text = "sales byday chg cust no";
+			this.btn_sales_byday_chg_cust_no.Text = "飼主番号";
 			//
 			// c1fg_sales_byday_detail
 			//
@@ -1816,21 +1816,21 @@ namespace EvviZo
 			this.rbtn_unpaid_daterange.Location = new System.Drawing.Point(448, 12);
 			this.rbtn_unpaid_daterange.Name = "rbtn_unpaid_daterange";
 			this.rbtn_unpaid_daterange.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_unpaid_daterange.Text = "unpaid daterange";
+			this.rbtn_unpaid_daterange.Text = "期間指定";
 			//
 			// rbtn_unpaid_all
 			//
 			this.rbtn_unpaid_all.Location = new System.Drawing.Point(596, 12);
 			this.rbtn_unpaid_all.Name = "rbtn_unpaid_all";
 			this.rbtn_unpaid_all.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_unpaid_all.Text = "unpaid all";
+			this.rbtn_unpaid_all.Text = "全て";
 			//
 			// btn_unpaid_total
 			//
 			this.btn_unpaid_total.Location = new System.Drawing.Point(744, 12);
 			this.btn_unpaid_total.Name = "btn_unpaid_total";
 			this.btn_unpaid_total.Size = new System.Drawing.Size(100, 30);
-			this.btn_unpaid_total.Text = "unpaid total";
+			this.btn_unpaid_total.Text = "集計";
 			//
 			// c1fg_unpaid
 			//
@@ -1843,14 +1843,14 @@ namespace EvviZo
 			this.btn_unpaid_registDB.Location = new System.Drawing.Point(12, 728);
 			this.btn_unpaid_registDB.Name = "btn_unpaid_registDB";
 			this.btn_unpaid_registDB.Size = new System.Drawing.Size(100, 30);
-			this.btn_unpaid_registDB.Text = "unpaid registDB";
+			this.btn_unpaid_registDB.Text = "登録";
 			//
 			// btn_unpaid_daterange
 			//
 			this.btn_unpaid_daterange.Location = new System.Drawing.Point(120, 728);
 			this.btn_unpaid_daterange.Name = "btn_unpaid_daterange";
 			this.btn_unpaid_daterange.Size = new System.Drawing.Size(100, 30);
-			this.btn_unpaid_daterange.Text = "unpaid daterange";
+			this.btn_unpaid_daterange.Text = "カレンダー";
 			//
 			// pnl_unpaid_deposit
 			//
@@ -1887,28 +1887,28 @@ namespace EvviZo
 			this.btn_deposit_daterange.Location = new System.Drawing.Point(448, 728);
 			this.btn_deposit_daterange.Name = "btn_deposit_daterange";
 			this.btn_deposit_daterange.Size = new System.Drawing.Size(100, 30);
-			this.btn_deposit_daterange.Text = "deposit daterange";
+			this.btn_deposit_daterange.Text = "カレンダー";
 			//
 			// rbtn_deposit_daterange
 			//
 			this.rbtn_deposit_daterange.Location = new System.Drawing.Point(556, 728);
 			this.rbtn_deposit_daterange.Name = "rbtn_deposit_daterange";
 			this.rbtn_deposit_daterange.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_deposit_daterange.Text = "deposit daterange";
+			this.rbtn_deposit_daterange.Text = "期間指定";
 			//
 			// rbtn_deposit_all
 			//
 			this.rbtn_deposit_all.Location = new System.Drawing.Point(704, 728);
 			this.rbtn_deposit_all.Name = "rbtn_deposit_all";
 			this.rbtn_deposit_all.Size = new System.Drawing.Size(140, 22);
-			this.rbtn_deposit_all.Text = "deposit all";
+			this.rbtn_deposit_all.Text = "全て";
 			//
 			// btn_deposit_total
 			//
 			this.btn_deposit_total.Location = new System.Drawing.Point(852, 728);
 			this.btn_deposit_total.Name = "btn_deposit_total";
 			this.btn_deposit_total.Size = new System.Drawing.Size(100, 30);
-			this.btn_deposit_total.Text = "deposit total";
+			this.btn_deposit_total.Text = "集計";
 			//
 			// FormSpreadsheet
 			//
