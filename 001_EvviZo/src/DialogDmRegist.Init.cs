@@ -123,70 +123,70 @@ namespace EvviZo
             this.lbl_regist_user5.Location = new System.Drawing.Point(8, 192);
             this.lbl_regist_user5.Name = "lbl_regist_user5";
             this.lbl_regist_user5.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user5.Text = "登録者5";
+            this.lbl_regist_user5.Text = "ユーザー5";
             //
             // lbl_regist_user4
             //
             this.lbl_regist_user4.Location = new System.Drawing.Point(134, 192);
             this.lbl_regist_user4.Name = "lbl_regist_user4";
             this.lbl_regist_user4.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user4.Text = "登録者4";
+            this.lbl_regist_user4.Text = "ユーザー4";
             //
             // lbl_regist_user3
             //
             this.lbl_regist_user3.Location = new System.Drawing.Point(260, 192);
             this.lbl_regist_user3.Name = "lbl_regist_user3";
             this.lbl_regist_user3.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user3.Text = "登録者3";
+            this.lbl_regist_user3.Text = "ユーザー3";
             //
             // lbl_regist_user2
             //
             this.lbl_regist_user2.Location = new System.Drawing.Point(386, 192);
             this.lbl_regist_user2.Name = "lbl_regist_user2";
             this.lbl_regist_user2.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user2.Text = "登録者2";
+            this.lbl_regist_user2.Text = "ユーザー2";
             //
             // rbtn_regist_user5
             //
             this.rbtn_regist_user5.Location = new System.Drawing.Point(512, 192);
             this.rbtn_regist_user5.Name = "rbtn_regist_user5";
             this.rbtn_regist_user5.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user5.Text = "登録者5";
+            this.rbtn_regist_user5.Text = "ユーザー5";
             //
             // rbtn_regist_user4
             //
             this.rbtn_regist_user4.Location = new System.Drawing.Point(658, 192);
             this.rbtn_regist_user4.Name = "rbtn_regist_user4";
             this.rbtn_regist_user4.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user4.Text = "登録者4";
+            this.rbtn_regist_user4.Text = "ユーザー4";
             //
             // rbtn_regist_user3
             //
             this.rbtn_regist_user3.Location = new System.Drawing.Point(804, 192);
             this.rbtn_regist_user3.Name = "rbtn_regist_user3";
             this.rbtn_regist_user3.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user3.Text = "登録者3";
+            this.rbtn_regist_user3.Text = "ユーザー3";
             //
             // rbtn_regist_user2
             //
             this.rbtn_regist_user2.Location = new System.Drawing.Point(8, 220);
             this.rbtn_regist_user2.Name = "rbtn_regist_user2";
             this.rbtn_regist_user2.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user2.Text = "登録者2";
+            this.rbtn_regist_user2.Text = "ユーザー2";
             //
             // rbtn_regist_user1
             //
             this.rbtn_regist_user1.Location = new System.Drawing.Point(154, 220);
             this.rbtn_regist_user1.Name = "rbtn_regist_user1";
             this.rbtn_regist_user1.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_regist_user1.Text = "登録者1";
+            this.rbtn_regist_user1.Text = "ユーザー1";
             //
             // lbl_regist_user1
             //
             this.lbl_regist_user1.Location = new System.Drawing.Point(300, 220);
             this.lbl_regist_user1.Name = "lbl_regist_user1";
             this.lbl_regist_user1.Size = new System.Drawing.Size(120, 20);
-            this.lbl_regist_user1.Text = "登録者1";
+            this.lbl_regist_user1.Text = "ユーザー1";
             //
             // btn_cancel
             //
