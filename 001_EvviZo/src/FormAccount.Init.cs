@@ -572,7 +572,7 @@ namespace EvviZo
 			this._lbl_ins_planname.Name = "lbl_ins_planname";
 			this._lbl_ins_planname.Size = new Size(120, 20);
 			this._lbl_ins_planname.TabIndex = 3;
-			this._lbl_ins_planname.Text = "ins_planname";
+			this._lbl_ins_planname.Text = "";
 			this._lbl_ins_planname.AutoSize = false;
 			this.Controls.Add(this._lbl_ins_planname);
 			//
@@ -582,7 +582,7 @@ namespace EvviZo
 			this._btn_paste_spec.Name = "btn_paste_spec";
 			this._btn_paste_spec.Size = new Size(90, 28);
 			this._btn_paste_spec.TabIndex = 4;
-			this._btn_paste_spec.Text = "paste_spec";
+			this._btn_paste_spec.Text = "明細貼り付け";
 			this._btn_paste_spec.UseVisualStyleBackColor = true;
 			this._btn_paste_spec.Click += new System.EventHandler(this.btn_paste_spec_Click);
 			this.Controls.Add(this._btn_paste_spec);
@@ -593,7 +593,7 @@ namespace EvviZo
 			this._btn_do_lastspec.Name = "btn_do_lastspec";
 			this._btn_do_lastspec.Size = new Size(90, 28);
 			this._btn_do_lastspec.TabIndex = 5;
-			this._btn_do_lastspec.Text = "do_lastspec";
+			this._btn_do_lastspec.Text = "前回Do";
 			this._btn_do_lastspec.UseVisualStyleBackColor = true;
 			this._btn_do_lastspec.Click += new System.EventHandler(this.btn_do_lastspec_Click);
 			this.Controls.Add(this._btn_do_lastspec);
@@ -604,7 +604,7 @@ namespace EvviZo
 			this._btn_setspec.Name = "btn_setspec";
 			this._btn_setspec.Size = new Size(90, 28);
 			this._btn_setspec.TabIndex = 6;
-			this._btn_setspec.Text = "setspec";
+			this._btn_setspec.Text = "料金・セット";
 			this._btn_setspec.UseVisualStyleBackColor = true;
 			this._btn_setspec.Click += new System.EventHandler(this.btn_setspec_Click);
 			this.Controls.Add(this._btn_setspec);
@@ -615,7 +615,7 @@ namespace EvviZo
 			this._btn_del_select.Name = "btn_del_select";
 			this._btn_del_select.Size = new Size(90, 28);
 			this._btn_del_select.TabIndex = 7;
-			this._btn_del_select.Text = "del_select";
+			this._btn_del_select.Text = "選択削除";
 			this._btn_del_select.UseVisualStyleBackColor = true;
 			this._btn_del_select.Click += new System.EventHandler(this.btn_del_select_Click);
 			this.Controls.Add(this._btn_del_select);
@@ -626,7 +626,7 @@ namespace EvviZo
 			this._btn_del_all.Name = "btn_del_all";
 			this._btn_del_all.Size = new Size(90, 28);
 			this._btn_del_all.TabIndex = 8;
-			this._btn_del_all.Text = "del_all";
+			this._btn_del_all.Text = "全削除";
 			this._btn_del_all.UseVisualStyleBackColor = true;
 			this._btn_del_all.Click += new System.EventHandler(this.btn_del_all_Click);
 			this.Controls.Add(this._btn_del_all);
@@ -694,7 +694,7 @@ namespace EvviZo
 			this._lbl_detaillist_subtotal.Name = "lbl_detaillist_subtotal";
 			this._lbl_detaillist_subtotal.Size = new Size(120, 20);
 			this._lbl_detaillist_subtotal.TabIndex = 15;
-			this._lbl_detaillist_subtotal.Text = "detaillist_subtotal";
+			this._lbl_detaillist_subtotal.Text = "";
 			this._lbl_detaillist_subtotal.AutoSize = false;
 			this.Controls.Add(this._lbl_detaillist_subtotal);
 			//
@@ -732,7 +732,7 @@ namespace EvviZo
 			this._btn_ins_setting.Name = "btn_ins_setting";
 			this._btn_ins_setting.Size = new Size(90, 28);
 			this._btn_ins_setting.TabIndex = 19;
-			this._btn_ins_setting.Text = "ins_setting";
+			this._btn_ins_setting.Text = "保険設定";
 			this._btn_ins_setting.UseVisualStyleBackColor = true;
 			this._btn_ins_setting.Click += new System.EventHandler(this.btn_ins_setting_Click);
 			this.Controls.Add(this._btn_ins_setting);
@@ -743,7 +743,7 @@ namespace EvviZo
 			this._lbl_onsetdate_cap.Name = "lbl_onsetdate_cap";
 			this._lbl_onsetdate_cap.Size = new Size(120, 20);
 			this._lbl_onsetdate_cap.TabIndex = 20;
-			this._lbl_onsetdate_cap.Text = "onsetdate_cap";
+			this._lbl_onsetdate_cap.Text = "発症日";
 			this._lbl_onsetdate_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_onsetdate_cap);
 			//
@@ -753,7 +753,7 @@ namespace EvviZo
 			this._btn_next_prev.Name = "btn_next_prev";
 			this._btn_next_prev.Size = new Size(90, 28);
 			this._btn_next_prev.TabIndex = 21;
-			this._btn_next_prev.Text = "next_prev";
+			this._btn_next_prev.Text = "次へ";
 			this._btn_next_prev.UseVisualStyleBackColor = true;
 			this._btn_next_prev.Click += new System.EventHandler(this.btn_next_prev_Click);
 			this.Controls.Add(this._btn_next_prev);
@@ -773,7 +773,7 @@ namespace EvviZo
 			this._gbx_disptype.Name = "gbx_disptype";
 			this._gbx_disptype.Size = new Size(200, 70);
 			this._gbx_disptype.TabIndex = 23;
-			this._gbx_disptype.Text = "disptype";
+			this._gbx_disptype.Text = "表示方法";
 			this.Controls.Add(this._gbx_disptype);
 			//
 			// rbtn_daybyday
@@ -782,7 +782,7 @@ namespace EvviZo
 			this._rbtn_daybyday.Name = "rbtn_daybyday";
 			this._rbtn_daybyday.Size = new Size(150, 22);
 			this._rbtn_daybyday.TabIndex = 24;
-			this._rbtn_daybyday.Text = "daybyday";
+			this._rbtn_daybyday.Text = "日別";
 			this._rbtn_daybyday.AutoSize = false;
 			this.Controls.Add(this._rbtn_daybyday);
 			//
@@ -792,7 +792,7 @@ namespace EvviZo
 			this._rbtn_combine.Name = "rbtn_combine";
 			this._rbtn_combine.Size = new Size(150, 22);
 			this._rbtn_combine.TabIndex = 25;
-			this._rbtn_combine.Text = "combine";
+			this._rbtn_combine.Text = "まとめる";
 			this._rbtn_combine.AutoSize = false;
 			this.Controls.Add(this._rbtn_combine);
 			//
@@ -802,7 +802,7 @@ namespace EvviZo
 			this._gbx_disppet.Name = "gbx_disppet";
 			this._gbx_disppet.Size = new Size(200, 70);
 			this._gbx_disppet.TabIndex = 26;
-			this._gbx_disppet.Text = "disppet";
+			this._gbx_disppet.Text = "表示ペット";
 			this.Controls.Add(this._gbx_disppet);
 			//
 			// rbtn_pet_apart
@@ -811,7 +811,7 @@ namespace EvviZo
 			this._rbtn_pet_apart.Name = "rbtn_pet_apart";
 			this._rbtn_pet_apart.Size = new Size(150, 22);
 			this._rbtn_pet_apart.TabIndex = 27;
-			this._rbtn_pet_apart.Text = "pet_apart";
+			this._rbtn_pet_apart.Text = "ペット別";
 			this._rbtn_pet_apart.AutoSize = false;
 			this.Controls.Add(this._rbtn_pet_apart);
 			//
@@ -821,7 +821,7 @@ namespace EvviZo
 			this._rbtn_pet_all.Name = "rbtn_pet_all";
 			this._rbtn_pet_all.Size = new Size(150, 22);
 			this._rbtn_pet_all.TabIndex = 28;
-			this._rbtn_pet_all.Text = "pet_all";
+			this._rbtn_pet_all.Text = "全ペット";
 			this._rbtn_pet_all.AutoSize = false;
 			this.Controls.Add(this._rbtn_pet_all);
 			//
@@ -919,7 +919,7 @@ namespace EvviZo
 			this._lbl_detaillist_count.Name = "lbl_detaillist_count";
 			this._lbl_detaillist_count.Size = new Size(120, 20);
 			this._lbl_detaillist_count.TabIndex = 38;
-			this._lbl_detaillist_count.Text = "detaillist_count";
+			this._lbl_detaillist_count.Text = "";
 			this._lbl_detaillist_count.AutoSize = false;
 			this.Controls.Add(this._lbl_detaillist_count);
 			//
@@ -939,7 +939,7 @@ namespace EvviZo
 			this._btn_onsetdate2_calender.Name = "btn_onsetdate2_calender";
 			this._btn_onsetdate2_calender.Size = new Size(90, 28);
 			this._btn_onsetdate2_calender.TabIndex = 40;
-			this._btn_onsetdate2_calender.Text = "onsetdate2_calender";
+			this._btn_onsetdate2_calender.Text = "カレンダー";
 			this._btn_onsetdate2_calender.UseVisualStyleBackColor = true;
 			this._btn_onsetdate2_calender.Click += new System.EventHandler(this.btn_onsetdate2_calender_Click);
 			this.Controls.Add(this._btn_onsetdate2_calender);
@@ -950,7 +950,7 @@ namespace EvviZo
 			this._btn_onsetdate1_calender.Name = "btn_onsetdate1_calender";
 			this._btn_onsetdate1_calender.Size = new Size(90, 28);
 			this._btn_onsetdate1_calender.TabIndex = 41;
-			this._btn_onsetdate1_calender.Text = "onsetdate1_calender";
+			this._btn_onsetdate1_calender.Text = "カレンダー";
 			this._btn_onsetdate1_calender.UseVisualStyleBackColor = true;
 			this._btn_onsetdate1_calender.Click += new System.EventHandler(this.btn_onsetdate1_calender_Click);
 			this.Controls.Add(this._btn_onsetdate1_calender);
@@ -993,7 +993,7 @@ namespace EvviZo
 			this._lbl_approval_no_cap.Name = "lbl_approval_no_cap";
 			this._lbl_approval_no_cap.Size = new Size(120, 20);
 			this._lbl_approval_no_cap.TabIndex = 46;
-			this._lbl_approval_no_cap.Text = "approval_no_cap";
+			this._lbl_approval_no_cap.Text = "承認番号";
 			this._lbl_approval_no_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_approval_no_cap);
 			//
@@ -1083,7 +1083,7 @@ namespace EvviZo
 			this._lbl_custname.Name = "lbl_custname";
 			this._lbl_custname.Size = new Size(120, 20);
 			this._lbl_custname.TabIndex = 55;
-			this._lbl_custname.Text = "custname";
+			this._lbl_custname.Text = "";
 			this._lbl_custname.AutoSize = false;
 			this.Controls.Add(this._lbl_custname);
 			//
@@ -1101,7 +1101,7 @@ namespace EvviZo
 			this._lbl_point_header.Name = "lbl_point_header";
 			this._lbl_point_header.Size = new Size(120, 20);
 			this._lbl_point_header.TabIndex = 57;
-			this._lbl_point_header.Text = "point_header";
+			this._lbl_point_header.Text = "ポイント";
 			this._lbl_point_header.AutoSize = false;
 			this.Controls.Add(this._lbl_point_header);
 			//
@@ -1121,7 +1121,7 @@ namespace EvviZo
 			this._lbl_deposit_header.Name = "lbl_deposit_header";
 			this._lbl_deposit_header.Size = new Size(120, 20);
 			this._lbl_deposit_header.TabIndex = 59;
-			this._lbl_deposit_header.Text = "deposit_header";
+			this._lbl_deposit_header.Text = "預り金";
 			this._lbl_deposit_header.AutoSize = false;
 			this.Controls.Add(this._lbl_deposit_header);
 			//
@@ -1141,7 +1141,7 @@ namespace EvviZo
 			this._lbl_unpaid_header.Name = "lbl_unpaid_header";
 			this._lbl_unpaid_header.Size = new Size(120, 20);
 			this._lbl_unpaid_header.TabIndex = 61;
-			this._lbl_unpaid_header.Text = "unpaid_header";
+			this._lbl_unpaid_header.Text = "未収金";
 			this._lbl_unpaid_header.AutoSize = false;
 			this.Controls.Add(this._lbl_unpaid_header);
 			//
@@ -1161,7 +1161,7 @@ namespace EvviZo
 			this._btn_consultdate.Name = "btn_consultdate";
 			this._btn_consultdate.Size = new Size(90, 28);
 			this._btn_consultdate.TabIndex = 63;
-			this._btn_consultdate.Text = "consultdate";
+			this._btn_consultdate.Text = "カレンダー";
 			this._btn_consultdate.UseVisualStyleBackColor = true;
 			this._btn_consultdate.Click += new System.EventHandler(this.btn_consultdate_Click);
 			this.Controls.Add(this._btn_consultdate);
@@ -1172,7 +1172,7 @@ namespace EvviZo
 			this._btn_add_spec.Name = "btn_add_spec";
 			this._btn_add_spec.Size = new Size(90, 28);
 			this._btn_add_spec.TabIndex = 64;
-			this._btn_add_spec.Text = "add_spec";
+			this._btn_add_spec.Text = "明細書追加";
 			this._btn_add_spec.UseVisualStyleBackColor = true;
 			this._btn_add_spec.Click += new System.EventHandler(this.btn_add_spec_Click);
 			this.Controls.Add(this._btn_add_spec);
@@ -1191,7 +1191,7 @@ namespace EvviZo
 			this._rbtn_disp_both.Name = "rbtn_disp_both";
 			this._rbtn_disp_both.Size = new Size(150, 22);
 			this._rbtn_disp_both.TabIndex = 66;
-			this._rbtn_disp_both.Text = "disp_both";
+			this._rbtn_disp_both.Text = "両方";
 			this._rbtn_disp_both.AutoSize = false;
 			this.Controls.Add(this._rbtn_disp_both);
 			//
@@ -1201,7 +1201,7 @@ namespace EvviZo
 			this._rbtn_disp_supplement.Name = "rbtn_disp_supplement";
 			this._rbtn_disp_supplement.Size = new Size(150, 22);
 			this._rbtn_disp_supplement.TabIndex = 67;
-			this._rbtn_disp_supplement.Text = "disp_supplement";
+			this._rbtn_disp_supplement.Text = "補足";
 			this._rbtn_disp_supplement.AutoSize = false;
 			this.Controls.Add(this._rbtn_disp_supplement);
 			//
@@ -1211,7 +1211,7 @@ namespace EvviZo
 			this._rbtn_disp_normal.Name = "rbtn_disp_normal";
 			this._rbtn_disp_normal.Size = new Size(150, 22);
 			this._rbtn_disp_normal.TabIndex = 68;
-			this._rbtn_disp_normal.Text = "disp_normal";
+			this._rbtn_disp_normal.Text = "通常";
 			this._rbtn_disp_normal.AutoSize = false;
 			this.Controls.Add(this._rbtn_disp_normal);
 			//
@@ -1221,7 +1221,7 @@ namespace EvviZo
 			this._gbx_insdata_page2.Name = "gbx_insdata_page2";
 			this._gbx_insdata_page2.Size = new Size(200, 70);
 			this._gbx_insdata_page2.TabIndex = 69;
-			this._gbx_insdata_page2.Text = "insdata_page2";
+			this._gbx_insdata_page2.Text = "保険情報";
 			this.Controls.Add(this._gbx_insdata_page2);
 			//
 			// pnl_detail
@@ -1246,7 +1246,7 @@ namespace EvviZo
 			this._gbx_paymentterm.Name = "gbx_paymentterm";
 			this._gbx_paymentterm.Size = new Size(200, 70);
 			this._gbx_paymentterm.TabIndex = 72;
-			this._gbx_paymentterm.Text = "paymentterm";
+			this._gbx_paymentterm.Text = "支払方法";
 			this.Controls.Add(this._gbx_paymentterm);
 			//
 			// rbtn_payment_creditcardall
@@ -1255,7 +1255,7 @@ namespace EvviZo
 			this._rbtn_payment_creditcardall.Name = "rbtn_payment_creditcardall";
 			this._rbtn_payment_creditcardall.Size = new Size(150, 22);
 			this._rbtn_payment_creditcardall.TabIndex = 73;
-			this._rbtn_payment_creditcardall.Text = "payment_creditcardall";
+			this._rbtn_payment_creditcardall.Text = "全額カード";
 			this._rbtn_payment_creditcardall.AutoSize = false;
 			this._rbtn_payment_creditcardall.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_creditcardall);
@@ -1266,7 +1266,7 @@ namespace EvviZo
 			this._rbtn_payment_cashall.Name = "rbtn_payment_cashall";
 			this._rbtn_payment_cashall.Size = new Size(150, 22);
 			this._rbtn_payment_cashall.TabIndex = 74;
-			this._rbtn_payment_cashall.Text = "payment_cashall";
+			this._rbtn_payment_cashall.Text = "全額現金";
 			this._rbtn_payment_cashall.AutoSize = false;
 			this._rbtn_payment_cashall.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_cashall);
@@ -1277,7 +1277,7 @@ namespace EvviZo
 			this._rbtn_payment_none.Name = "rbtn_payment_none";
 			this._rbtn_payment_none.Size = new Size(150, 22);
 			this._rbtn_payment_none.TabIndex = 75;
-			this._rbtn_payment_none.Text = "payment_none";
+			this._rbtn_payment_none.Text = "支払なし";
 			this._rbtn_payment_none.AutoSize = false;
 			this._rbtn_payment_none.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_none);
@@ -1288,7 +1288,7 @@ namespace EvviZo
 			this._rbtn_payment_both.Name = "rbtn_payment_both";
 			this._rbtn_payment_both.Size = new Size(150, 22);
 			this._rbtn_payment_both.TabIndex = 76;
-			this._rbtn_payment_both.Text = "payment_both";
+			this._rbtn_payment_both.Text = "現金とカード";
 			this._rbtn_payment_both.AutoSize = false;
 			this._rbtn_payment_both.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_payment_both);
@@ -1299,7 +1299,7 @@ namespace EvviZo
 			this._gbx_deposit.Name = "gbx_deposit";
 			this._gbx_deposit.Size = new Size(200, 70);
 			this._gbx_deposit.TabIndex = 77;
-			this._gbx_deposit.Text = "deposit";
+			this._gbx_deposit.Text = "預り金";
 			this.Controls.Add(this._gbx_deposit);
 			//
 			// rbtn_deposit_payoff
@@ -1308,7 +1308,7 @@ namespace EvviZo
 			this._rbtn_deposit_payoff.Name = "rbtn_deposit_payoff";
 			this._rbtn_deposit_payoff.Size = new Size(150, 22);
 			this._rbtn_deposit_payoff.TabIndex = 78;
-			this._rbtn_deposit_payoff.Text = "deposit_payoff";
+			this._rbtn_deposit_payoff.Text = "全額使用";
 			this._rbtn_deposit_payoff.AutoSize = false;
 			this._rbtn_deposit_payoff.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_deposit_payoff);
@@ -1319,7 +1319,7 @@ namespace EvviZo
 			this._rbtn_deposit_usepart.Name = "rbtn_deposit_usepart";
 			this._rbtn_deposit_usepart.Size = new Size(150, 22);
 			this._rbtn_deposit_usepart.TabIndex = 79;
-			this._rbtn_deposit_usepart.Text = "deposit_usepart";
+			this._rbtn_deposit_usepart.Text = "一部使用";
 			this._rbtn_deposit_usepart.AutoSize = false;
 			this._rbtn_deposit_usepart.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_deposit_usepart);
@@ -1330,7 +1330,7 @@ namespace EvviZo
 			this._rbtn_deposit_none_use.Name = "rbtn_deposit_none_use";
 			this._rbtn_deposit_none_use.Size = new Size(150, 22);
 			this._rbtn_deposit_none_use.TabIndex = 80;
-			this._rbtn_deposit_none_use.Text = "deposit_none_use";
+			this._rbtn_deposit_none_use.Text = "使用しない";
 			this._rbtn_deposit_none_use.AutoSize = false;
 			this._rbtn_deposit_none_use.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._rbtn_deposit_none_use);
@@ -1341,7 +1341,7 @@ namespace EvviZo
 			this._lbl_payment_edit_creditcard_cap.Name = "lbl_payment_edit_creditcard_cap";
 			this._lbl_payment_edit_creditcard_cap.Size = new Size(120, 20);
 			this._lbl_payment_edit_creditcard_cap.TabIndex = 81;
-			this._lbl_payment_edit_creditcard_cap.Text = "payment_edit_creditcard_cap";
+			this._lbl_payment_edit_creditcard_cap.Text = "カード";
 			this._lbl_payment_edit_creditcard_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_edit_creditcard_cap);
 			//
@@ -1351,7 +1351,7 @@ namespace EvviZo
 			this._lbl_payment_edit_cash_cap.Name = "lbl_payment_edit_cash_cap";
 			this._lbl_payment_edit_cash_cap.Size = new Size(120, 20);
 			this._lbl_payment_edit_cash_cap.TabIndex = 82;
-			this._lbl_payment_edit_cash_cap.Text = "payment_edit_cash_cap";
+			this._lbl_payment_edit_cash_cap.Text = "現金";
 			this._lbl_payment_edit_cash_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_edit_cash_cap);
 			//
@@ -1361,7 +1361,7 @@ namespace EvviZo
 			this._lbl_bill_result.Name = "lbl_bill_result";
 			this._lbl_bill_result.Size = new Size(120, 20);
 			this._lbl_bill_result.TabIndex = 83;
-			this._lbl_bill_result.Text = "bill_result";
+			this._lbl_bill_result.Text = "";
 			this._lbl_bill_result.AutoSize = false;
 			this.Controls.Add(this._lbl_bill_result);
 			//
@@ -1381,7 +1381,7 @@ namespace EvviZo
 			this._lbl_charge_line.Name = "lbl_charge_line";
 			this._lbl_charge_line.Size = new Size(120, 20);
 			this._lbl_charge_line.TabIndex = 85;
-			this._lbl_charge_line.Text = "charge_line";
+			this._lbl_charge_line.Text = "";
 			this._lbl_charge_line.AutoSize = false;
 			this.Controls.Add(this._lbl_charge_line);
 			//
@@ -1421,7 +1421,7 @@ namespace EvviZo
 			this._lbl_deposit_remain.Name = "lbl_deposit_remain";
 			this._lbl_deposit_remain.Size = new Size(120, 20);
 			this._lbl_deposit_remain.TabIndex = 89;
-			this._lbl_deposit_remain.Text = "deposit_remain";
+			this._lbl_deposit_remain.Text = "";
 			this._lbl_deposit_remain.AutoSize = false;
 			this.Controls.Add(this._lbl_deposit_remain);
 			//
@@ -1431,7 +1431,7 @@ namespace EvviZo
 			this._lbl_deposit_total.Name = "lbl_deposit_total";
 			this._lbl_deposit_total.Size = new Size(120, 20);
 			this._lbl_deposit_total.TabIndex = 90;
-			this._lbl_deposit_total.Text = "deposit_total";
+			this._lbl_deposit_total.Text = "";
 			this._lbl_deposit_total.AutoSize = false;
 			this.Controls.Add(this._lbl_deposit_total);
 			//
@@ -1451,7 +1451,7 @@ namespace EvviZo
 			this._gbx_ins_specsheet.Name = "gbx_ins_specsheet";
 			this._gbx_ins_specsheet.Size = new Size(200, 70);
 			this._gbx_ins_specsheet.TabIndex = 92;
-			this._gbx_ins_specsheet.Text = "ins_specsheet";
+			this._gbx_ins_specsheet.Text = "保険明細";
 			this.Controls.Add(this._gbx_ins_specsheet);
 			//
 			// Label148
@@ -1480,7 +1480,7 @@ namespace EvviZo
 			this._lbl_copayment.Name = "lbl_copayment";
 			this._lbl_copayment.Size = new Size(120, 20);
 			this._lbl_copayment.TabIndex = 95;
-			this._lbl_copayment.Text = "copayment";
+			this._lbl_copayment.Text = "";
 			this._lbl_copayment.AutoSize = false;
 			this.Controls.Add(this._lbl_copayment);
 			//
@@ -1490,7 +1490,7 @@ namespace EvviZo
 			this._lbl_insurancepayment.Name = "lbl_insurancepayment";
 			this._lbl_insurancepayment.Size = new Size(120, 20);
 			this._lbl_insurancepayment.TabIndex = 96;
-			this._lbl_insurancepayment.Text = "insurancepayment";
+			this._lbl_insurancepayment.Text = "";
 			this._lbl_insurancepayment.AutoSize = false;
 			this.Controls.Add(this._lbl_insurancepayment);
 			//
@@ -1500,7 +1500,7 @@ namespace EvviZo
 			this._lbl_op_count_specsheet.Name = "lbl_op_count_specsheet";
 			this._lbl_op_count_specsheet.Size = new Size(120, 20);
 			this._lbl_op_count_specsheet.TabIndex = 97;
-			this._lbl_op_count_specsheet.Text = "op_count_specsheet";
+			this._lbl_op_count_specsheet.Text = "";
 			this._lbl_op_count_specsheet.AutoSize = false;
 			this.Controls.Add(this._lbl_op_count_specsheet);
 			//
@@ -1510,7 +1510,7 @@ namespace EvviZo
 			this._lbl_inpatient_count_specsheet.Name = "lbl_inpatient_count_specsheet";
 			this._lbl_inpatient_count_specsheet.Size = new Size(120, 20);
 			this._lbl_inpatient_count_specsheet.TabIndex = 98;
-			this._lbl_inpatient_count_specsheet.Text = "inpatient_count_specsheet";
+			this._lbl_inpatient_count_specsheet.Text = "";
 			this._lbl_inpatient_count_specsheet.AutoSize = false;
 			this.Controls.Add(this._lbl_inpatient_count_specsheet);
 			//
@@ -1520,7 +1520,7 @@ namespace EvviZo
 			this._lbl_outpatient_count_specsheet.Name = "lbl_outpatient_count_specsheet";
 			this._lbl_outpatient_count_specsheet.Size = new Size(120, 20);
 			this._lbl_outpatient_count_specsheet.TabIndex = 99;
-			this._lbl_outpatient_count_specsheet.Text = "outpatient_count_specsheet";
+			this._lbl_outpatient_count_specsheet.Text = "";
 			this._lbl_outpatient_count_specsheet.AutoSize = false;
 			this.Controls.Add(this._lbl_outpatient_count_specsheet);
 			//
@@ -1530,7 +1530,7 @@ namespace EvviZo
 			this._btn_pay.Name = "btn_pay";
 			this._btn_pay.Size = new Size(90, 28);
 			this._btn_pay.TabIndex = 100;
-			this._btn_pay.Text = "pay";
+			this._btn_pay.Text = "精算";
 			this._btn_pay.UseVisualStyleBackColor = true;
 			this._btn_pay.Click += new System.EventHandler(this.btn_pay_Click);
 			this.Controls.Add(this._btn_pay);
@@ -1597,7 +1597,7 @@ namespace EvviZo
 			this._btn_print_specsheet.Name = "btn_print_specsheet";
 			this._btn_print_specsheet.Size = new Size(90, 28);
 			this._btn_print_specsheet.TabIndex = 106;
-			this._btn_print_specsheet.Text = "print_specsheet";
+			this._btn_print_specsheet.Text = "明細書印刷";
 			this._btn_print_specsheet.UseVisualStyleBackColor = true;
 			this._btn_print_specsheet.Click += new System.EventHandler(this.btn_print_specsheet_Click);
 			this.Controls.Add(this._btn_print_specsheet);
@@ -1618,7 +1618,7 @@ namespace EvviZo
 			this._lbl_subtotal.Name = "lbl_subtotal";
 			this._lbl_subtotal.Size = new Size(120, 20);
 			this._lbl_subtotal.TabIndex = 108;
-			this._lbl_subtotal.Text = "subtotal";
+			this._lbl_subtotal.Text = "";
 			this._lbl_subtotal.AutoSize = false;
 			this.Controls.Add(this._lbl_subtotal);
 			//
@@ -1648,7 +1648,7 @@ namespace EvviZo
 			this._lbl_payment_result_cap.Name = "lbl_payment_result_cap";
 			this._lbl_payment_result_cap.Size = new Size(120, 20);
 			this._lbl_payment_result_cap.TabIndex = 111;
-			this._lbl_payment_result_cap.Text = "payment_result_cap";
+			this._lbl_payment_result_cap.Text = "入金額";
 			this._lbl_payment_result_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_result_cap);
 			//
@@ -1658,7 +1658,7 @@ namespace EvviZo
 			this._lbl_wotax_intax.Name = "lbl_wotax_intax";
 			this._lbl_wotax_intax.Size = new Size(120, 20);
 			this._lbl_wotax_intax.TabIndex = 112;
-			this._lbl_wotax_intax.Text = "wotax_intax";
+			this._lbl_wotax_intax.Text = "";
 			this._lbl_wotax_intax.AutoSize = false;
 			this.Controls.Add(this._lbl_wotax_intax);
 			//
@@ -1668,7 +1668,7 @@ namespace EvviZo
 			this._lbl_tax_intax.Name = "lbl_tax_intax";
 			this._lbl_tax_intax.Size = new Size(120, 20);
 			this._lbl_tax_intax.TabIndex = 113;
-			this._lbl_tax_intax.Text = "tax_intax";
+			this._lbl_tax_intax.Text = "";
 			this._lbl_tax_intax.AutoSize = false;
 			this.Controls.Add(this._lbl_tax_intax);
 			//
@@ -1698,7 +1698,7 @@ namespace EvviZo
 			this._lbl_remain_result.Name = "lbl_remain_result";
 			this._lbl_remain_result.Size = new Size(120, 20);
 			this._lbl_remain_result.TabIndex = 116;
-			this._lbl_remain_result.Text = "remain_result";
+			this._lbl_remain_result.Text = "";
 			this._lbl_remain_result.AutoSize = false;
 			this._lbl_remain_result.TextChanged += new System.EventHandler(this.ChangeAmount_TextChanged);
 			this.Controls.Add(this._lbl_remain_result);
@@ -1709,7 +1709,7 @@ namespace EvviZo
 			this._lbl_payment_result.Name = "lbl_payment_result";
 			this._lbl_payment_result.Size = new Size(120, 20);
 			this._lbl_payment_result.TabIndex = 117;
-			this._lbl_payment_result.Text = "payment_result";
+			this._lbl_payment_result.Text = "";
 			this._lbl_payment_result.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_result);
 			//
@@ -1719,7 +1719,7 @@ namespace EvviZo
 			this._lbl_total_intax.Name = "lbl_total_intax";
 			this._lbl_total_intax.Size = new Size(120, 20);
 			this._lbl_total_intax.TabIndex = 118;
-			this._lbl_total_intax.Text = "total_intax";
+			this._lbl_total_intax.Text = "";
 			this._lbl_total_intax.AutoSize = false;
 			this.Controls.Add(this._lbl_total_intax);
 			//
@@ -1749,7 +1749,7 @@ namespace EvviZo
 			this._btn_change_discountmethod.Name = "btn_change_discountmethod";
 			this._btn_change_discountmethod.Size = new Size(90, 28);
 			this._btn_change_discountmethod.TabIndex = 121;
-			this._btn_change_discountmethod.Text = "change_discountmethod";
+			this._btn_change_discountmethod.Text = "値引方法";
 			this._btn_change_discountmethod.UseVisualStyleBackColor = true;
 			this._btn_change_discountmethod.Click += new System.EventHandler(this.btn_change_discountmethod_Click);
 			this.Controls.Add(this._btn_change_discountmethod);
@@ -1786,7 +1786,7 @@ namespace EvviZo
 			this._lbl_deposit_apply.Name = "lbl_deposit_apply";
 			this._lbl_deposit_apply.Size = new Size(120, 20);
 			this._lbl_deposit_apply.TabIndex = 125;
-			this._lbl_deposit_apply.Text = "deposit_apply";
+			this._lbl_deposit_apply.Text = "預り金使用";
 			this._lbl_deposit_apply.AutoSize = false;
 			this.Controls.Add(this._lbl_deposit_apply);
 			//
@@ -1840,7 +1840,7 @@ namespace EvviZo
 			this._lbl_cap_payment.Name = "lbl_cap_payment";
 			this._lbl_cap_payment.Size = new Size(120, 20);
 			this._lbl_cap_payment.TabIndex = 131;
-			this._lbl_cap_payment.Text = "cap_payment";
+			this._lbl_cap_payment.Text = "支払額";
 			this._lbl_cap_payment.AutoSize = false;
 			this.Controls.Add(this._lbl_cap_payment);
 			//
@@ -1850,7 +1850,7 @@ namespace EvviZo
 			this._lbl_payment_cash_title.Name = "lbl_payment_cash_title";
 			this._lbl_payment_cash_title.Size = new Size(120, 20);
 			this._lbl_payment_cash_title.TabIndex = 132;
-			this._lbl_payment_cash_title.Text = "payment_cash_title";
+			this._lbl_payment_cash_title.Text = "現金";
 			this._lbl_payment_cash_title.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_cash_title);
 			//
@@ -1860,7 +1860,7 @@ namespace EvviZo
 			this._lbl_payment_creditcard_title.Name = "lbl_payment_creditcard_title";
 			this._lbl_payment_creditcard_title.Size = new Size(120, 20);
 			this._lbl_payment_creditcard_title.TabIndex = 133;
-			this._lbl_payment_creditcard_title.Text = "payment_creditcard_title";
+			this._lbl_payment_creditcard_title.Text = "カード";
 			this._lbl_payment_creditcard_title.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_creditcard_title);
 			//
@@ -1870,7 +1870,7 @@ namespace EvviZo
 			this._lbl_payment_creditcard.Name = "lbl_payment_creditcard";
 			this._lbl_payment_creditcard.Size = new Size(120, 20);
 			this._lbl_payment_creditcard.TabIndex = 134;
-			this._lbl_payment_creditcard.Text = "payment_creditcard";
+			this._lbl_payment_creditcard.Text = "";
 			this._lbl_payment_creditcard.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_creditcard);
 			//
@@ -1880,7 +1880,7 @@ namespace EvviZo
 			this._lbl_payment_cash.Name = "lbl_payment_cash";
 			this._lbl_payment_cash.Size = new Size(120, 20);
 			this._lbl_payment_cash.TabIndex = 135;
-			this._lbl_payment_cash.Text = "payment_cash";
+			this._lbl_payment_cash.Text = "";
 			this._lbl_payment_cash.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_cash);
 			//
@@ -1890,7 +1890,7 @@ namespace EvviZo
 			this._lbl_payment_creditcardcorp.Name = "lbl_payment_creditcardcorp";
 			this._lbl_payment_creditcardcorp.Size = new Size(120, 20);
 			this._lbl_payment_creditcardcorp.TabIndex = 136;
-			this._lbl_payment_creditcardcorp.Text = "payment_creditcardcorp";
+			this._lbl_payment_creditcardcorp.Text = "";
 			this._lbl_payment_creditcardcorp.AutoSize = false;
 			this.Controls.Add(this._lbl_payment_creditcardcorp);
 			//
@@ -1900,7 +1900,7 @@ namespace EvviZo
 			this._btn_point.Name = "btn_point";
 			this._btn_point.Size = new Size(90, 28);
 			this._btn_point.TabIndex = 137;
-			this._btn_point.Text = "point";
+			this._btn_point.Text = "ポイント";
 			this._btn_point.UseVisualStyleBackColor = true;
 			this._btn_point.Click += new System.EventHandler(this.btn_point_Click);
 			this.Controls.Add(this._btn_point);
@@ -1927,7 +1927,7 @@ namespace EvviZo
 			this._lbl_attending.Name = "lbl_attending";
 			this._lbl_attending.Size = new Size(120, 20);
 			this._lbl_attending.TabIndex = 140;
-			this._lbl_attending.Text = "attending";
+			this._lbl_attending.Text = "";
 			this._lbl_attending.AutoSize = false;
 			this.Controls.Add(this._lbl_attending);
 			//
@@ -1937,7 +1937,7 @@ namespace EvviZo
 			this._lbl_attending_cap.Name = "lbl_attending_cap";
 			this._lbl_attending_cap.Size = new Size(120, 20);
 			this._lbl_attending_cap.TabIndex = 141;
-			this._lbl_attending_cap.Text = "attending_cap";
+			this._lbl_attending_cap.Text = "担当医";
 			this._lbl_attending_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_attending_cap);
 			//
@@ -1947,7 +1947,7 @@ namespace EvviZo
 			this._lbl_msg_specsheet.Name = "lbl_msg_specsheet";
 			this._lbl_msg_specsheet.Size = new Size(120, 20);
 			this._lbl_msg_specsheet.TabIndex = 142;
-			this._lbl_msg_specsheet.Text = "msg_specsheet";
+			this._lbl_msg_specsheet.Text = "";
 			this._lbl_msg_specsheet.AutoSize = false;
 			this.Controls.Add(this._lbl_msg_specsheet);
 			//
@@ -1965,7 +1965,7 @@ namespace EvviZo
 			this._lbl_approval_no.Name = "lbl_approval_no";
 			this._lbl_approval_no.Size = new Size(120, 20);
 			this._lbl_approval_no.TabIndex = 144;
-			this._lbl_approval_no.Text = "approval_no";
+			this._lbl_approval_no.Text = "";
 			this._lbl_approval_no.AutoSize = false;
 			this.Controls.Add(this._lbl_approval_no);
 			//
@@ -1975,7 +1975,7 @@ namespace EvviZo
 			this._lbl_onsetdate.Name = "lbl_onsetdate";
 			this._lbl_onsetdate.Size = new Size(120, 20);
 			this._lbl_onsetdate.TabIndex = 145;
-			this._lbl_onsetdate.Text = "onsetdate";
+			this._lbl_onsetdate.Text = "発症日";
 			this._lbl_onsetdate.AutoSize = false;
 			this.Controls.Add(this._lbl_onsetdate);
 			//
@@ -1985,7 +1985,7 @@ namespace EvviZo
 			this._lbl_ins_terminatedate.Name = "lbl_ins_terminatedate";
 			this._lbl_ins_terminatedate.Size = new Size(120, 20);
 			this._lbl_ins_terminatedate.TabIndex = 146;
-			this._lbl_ins_terminatedate.Text = "ins_terminatedate";
+			this._lbl_ins_terminatedate.Text = "";
 			this._lbl_ins_terminatedate.AutoSize = false;
 			this.Controls.Add(this._lbl_ins_terminatedate);
 			//
@@ -1995,7 +1995,7 @@ namespace EvviZo
 			this._lbl_ins_no.Name = "lbl_ins_no";
 			this._lbl_ins_no.Size = new Size(120, 20);
 			this._lbl_ins_no.TabIndex = 147;
-			this._lbl_ins_no.Text = "ins_no";
+			this._lbl_ins_no.Text = "";
 			this._lbl_ins_no.AutoSize = false;
 			this.Controls.Add(this._lbl_ins_no);
 			//
@@ -2013,7 +2013,7 @@ namespace EvviZo
 			this._lbl_tax_outtax_cap.Name = "lbl_tax_outtax_cap";
 			this._lbl_tax_outtax_cap.Size = new Size(120, 20);
 			this._lbl_tax_outtax_cap.TabIndex = 149;
-			this._lbl_tax_outtax_cap.Text = "tax_outtax_cap";
+			this._lbl_tax_outtax_cap.Text = "消費税";
 			this._lbl_tax_outtax_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_tax_outtax_cap);
 			//
@@ -2023,7 +2023,7 @@ namespace EvviZo
 			this._lbl_tax_outtax.Name = "lbl_tax_outtax";
 			this._lbl_tax_outtax.Size = new Size(120, 20);
 			this._lbl_tax_outtax.TabIndex = 150;
-			this._lbl_tax_outtax.Text = "tax_outtax";
+			this._lbl_tax_outtax.Text = "";
 			this._lbl_tax_outtax.AutoSize = false;
 			this.Controls.Add(this._lbl_tax_outtax);
 			//
@@ -2043,7 +2043,7 @@ namespace EvviZo
 			this._lbl_total_outtax.Name = "lbl_total_outtax";
 			this._lbl_total_outtax.Size = new Size(120, 20);
 			this._lbl_total_outtax.TabIndex = 152;
-			this._lbl_total_outtax.Text = "total_outtax";
+			this._lbl_total_outtax.Text = "";
 			this._lbl_total_outtax.AutoSize = false;
 			this.Controls.Add(this._lbl_total_outtax);
 			//
@@ -2071,7 +2071,7 @@ namespace EvviZo
 			this._DEBUG_lbl_tax_type.Name = "DEBUG_lbl_tax_type";
 			this._DEBUG_lbl_tax_type.Size = new Size(120, 20);
 			this._DEBUG_lbl_tax_type.TabIndex = 155;
-			this._DEBUG_lbl_tax_type.Text = "DEBUG_lbl_tax_type";
+			this._DEBUG_lbl_tax_type.Text = "";
 			this._DEBUG_lbl_tax_type.AutoSize = false;
 			this.Controls.Add(this._DEBUG_lbl_tax_type);
 			//
@@ -2181,7 +2181,7 @@ namespace EvviZo
 			this._dbtn_consult_category8.Name = "dbtn_consult_category8";
 			this._dbtn_consult_category8.Size = new Size(90, 28);
 			this._dbtn_consult_category8.TabIndex = 167;
-			this._dbtn_consult_category8.Text = "consult_category8";
+			this._dbtn_consult_category8.Text = "";
 			this._dbtn_consult_category8.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category8.Tag = "8";
 			this._dbtn_consult_category8.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2193,7 +2193,7 @@ namespace EvviZo
 			this._dbtn_consult_category7.Name = "dbtn_consult_category7";
 			this._dbtn_consult_category7.Size = new Size(90, 28);
 			this._dbtn_consult_category7.TabIndex = 168;
-			this._dbtn_consult_category7.Text = "consult_category7";
+			this._dbtn_consult_category7.Text = "";
 			this._dbtn_consult_category7.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category7.Tag = "7";
 			this._dbtn_consult_category7.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2205,7 +2205,7 @@ namespace EvviZo
 			this._dbtn_consult_category6.Name = "dbtn_consult_category6";
 			this._dbtn_consult_category6.Size = new Size(90, 28);
 			this._dbtn_consult_category6.TabIndex = 169;
-			this._dbtn_consult_category6.Text = "consult_category6";
+			this._dbtn_consult_category6.Text = "";
 			this._dbtn_consult_category6.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category6.Tag = "6";
 			this._dbtn_consult_category6.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2217,7 +2217,7 @@ namespace EvviZo
 			this._dbtn_consult_category5.Name = "dbtn_consult_category5";
 			this._dbtn_consult_category5.Size = new Size(90, 28);
 			this._dbtn_consult_category5.TabIndex = 170;
-			this._dbtn_consult_category5.Text = "consult_category5";
+			this._dbtn_consult_category5.Text = "";
 			this._dbtn_consult_category5.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category5.Tag = "5";
 			this._dbtn_consult_category5.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2229,7 +2229,7 @@ namespace EvviZo
 			this._dbtn_consult_category4.Name = "dbtn_consult_category4";
 			this._dbtn_consult_category4.Size = new Size(90, 28);
 			this._dbtn_consult_category4.TabIndex = 171;
-			this._dbtn_consult_category4.Text = "consult_category4";
+			this._dbtn_consult_category4.Text = "";
 			this._dbtn_consult_category4.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category4.Tag = "4";
 			this._dbtn_consult_category4.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2241,7 +2241,7 @@ namespace EvviZo
 			this._dbtn_consult_category3.Name = "dbtn_consult_category3";
 			this._dbtn_consult_category3.Size = new Size(90, 28);
 			this._dbtn_consult_category3.TabIndex = 172;
-			this._dbtn_consult_category3.Text = "consult_category3";
+			this._dbtn_consult_category3.Text = "";
 			this._dbtn_consult_category3.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category3.Tag = "3";
 			this._dbtn_consult_category3.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2253,7 +2253,7 @@ namespace EvviZo
 			this._dbtn_consult_category2.Name = "dbtn_consult_category2";
 			this._dbtn_consult_category2.Size = new Size(90, 28);
 			this._dbtn_consult_category2.TabIndex = 173;
-			this._dbtn_consult_category2.Text = "consult_category2";
+			this._dbtn_consult_category2.Text = "";
 			this._dbtn_consult_category2.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category2.Tag = "2";
 			this._dbtn_consult_category2.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2265,7 +2265,7 @@ namespace EvviZo
 			this._dbtn_consult_category1.Name = "dbtn_consult_category1";
 			this._dbtn_consult_category1.Size = new Size(90, 28);
 			this._dbtn_consult_category1.TabIndex = 174;
-			this._dbtn_consult_category1.Text = "consult_category1";
+			this._dbtn_consult_category1.Text = "";
 			this._dbtn_consult_category1.UseVisualStyleBackColor = true;
 			this._dbtn_consult_category1.Tag = "1";
 			this._dbtn_consult_category1.MouseClick += new System.Windows.Forms.MouseEventHandler(this.RyokinButton_MouseClick);
@@ -2277,7 +2277,7 @@ namespace EvviZo
 			this._lbl_karte_no.Name = "lbl_karte_no";
 			this._lbl_karte_no.Size = new Size(120, 20);
 			this._lbl_karte_no.TabIndex = 175;
-			this._lbl_karte_no.Text = "karte_no";
+			this._lbl_karte_no.Text = "";
 			this._lbl_karte_no.AutoSize = false;
 			this.Controls.Add(this._lbl_karte_no);
 			//
@@ -2312,7 +2312,7 @@ namespace EvviZo
 			this._lbl_disclaimer.Name = "lbl_disclaimer";
 			this._lbl_disclaimer.Size = new Size(120, 20);
 			this._lbl_disclaimer.TabIndex = 179;
-			this._lbl_disclaimer.Text = "disclaimer";
+			this._lbl_disclaimer.Text = "";
 			this._lbl_disclaimer.AutoSize = false;
 			this.Controls.Add(this._lbl_disclaimer);
 			//
@@ -2322,7 +2322,7 @@ namespace EvviZo
 			this._lbl_inpatient_count.Name = "lbl_inpatient_count";
 			this._lbl_inpatient_count.Size = new Size(120, 20);
 			this._lbl_inpatient_count.TabIndex = 180;
-			this._lbl_inpatient_count.Text = "inpatient_count";
+			this._lbl_inpatient_count.Text = "入院";
 			this._lbl_inpatient_count.AutoSize = false;
 			this.Controls.Add(this._lbl_inpatient_count);
 			//
@@ -2332,7 +2332,7 @@ namespace EvviZo
 			this._lbl_op_count.Name = "lbl_op_count";
 			this._lbl_op_count.Size = new Size(120, 20);
 			this._lbl_op_count.TabIndex = 181;
-			this._lbl_op_count.Text = "op_count";
+			this._lbl_op_count.Text = "手術";
 			this._lbl_op_count.AutoSize = false;
 			this.Controls.Add(this._lbl_op_count);
 			//
@@ -2342,7 +2342,7 @@ namespace EvviZo
 			this._lbl_outpatient_count.Name = "lbl_outpatient_count";
 			this._lbl_outpatient_count.Size = new Size(120, 20);
 			this._lbl_outpatient_count.TabIndex = 182;
-			this._lbl_outpatient_count.Text = "outpatient_count";
+			this._lbl_outpatient_count.Text = "通院";
 			this._lbl_outpatient_count.AutoSize = false;
 			this.Controls.Add(this._lbl_outpatient_count);
 			//
@@ -2368,7 +2368,7 @@ namespace EvviZo
 			this._btn_diagnosis.Name = "btn_diagnosis";
 			this._btn_diagnosis.Size = new Size(90, 28);
 			this._btn_diagnosis.TabIndex = 185;
-			this._btn_diagnosis.Text = "diagnosis";
+			this._btn_diagnosis.Text = "病名";
 			this._btn_diagnosis.UseVisualStyleBackColor = true;
 			this._btn_diagnosis.Click += new System.EventHandler(this.btn_diagnosis_Click);
 			this.Controls.Add(this._btn_diagnosis);
@@ -2379,7 +2379,7 @@ namespace EvviZo
 			this._btn_diagnosis2_pf.Name = "btn_diagnosis2_pf";
 			this._btn_diagnosis2_pf.Size = new Size(90, 28);
 			this._btn_diagnosis2_pf.TabIndex = 186;
-			this._btn_diagnosis2_pf.Text = "diagnosis2_pf";
+			this._btn_diagnosis2_pf.Text = "病名2";
 			this._btn_diagnosis2_pf.UseVisualStyleBackColor = true;
 			this._btn_diagnosis2_pf.Click += new System.EventHandler(this.btn_diagnosis2_pf_Click);
 			this.Controls.Add(this._btn_diagnosis2_pf);
@@ -2390,7 +2390,7 @@ namespace EvviZo
 			this._btn_diagnosis1_pf.Name = "btn_diagnosis1_pf";
 			this._btn_diagnosis1_pf.Size = new Size(90, 28);
 			this._btn_diagnosis1_pf.TabIndex = 187;
-			this._btn_diagnosis1_pf.Text = "diagnosis1_pf";
+			this._btn_diagnosis1_pf.Text = "病名1";
 			this._btn_diagnosis1_pf.UseVisualStyleBackColor = true;
 			this._btn_diagnosis1_pf.Click += new System.EventHandler(this.btn_diagnosis1_pf_Click);
 			this.Controls.Add(this._btn_diagnosis1_pf);
@@ -2410,7 +2410,7 @@ namespace EvviZo
 			this._cbx_ins.Name = "cbx_ins";
 			this._cbx_ins.Size = new Size(150, 22);
 			this._cbx_ins.TabIndex = 189;
-			this._cbx_ins.Text = "ins";
+			this._cbx_ins.Text = "保険を使う";
 			this._cbx_ins.AutoSize = false;
 			this._cbx_ins.CheckedChanged += new System.EventHandler(this.cbx_ins_CheckedChanged);
 			this.Controls.Add(this._cbx_ins);
@@ -2431,7 +2431,7 @@ namespace EvviZo
 			this._lbl_is_use_ins.Name = "lbl_is_use_ins";
 			this._lbl_is_use_ins.Size = new Size(120, 20);
 			this._lbl_is_use_ins.TabIndex = 191;
-			this._lbl_is_use_ins.Text = "is_use_ins";
+			this._lbl_is_use_ins.Text = "";
 			this._lbl_is_use_ins.AutoSize = false;
 			this.Controls.Add(this._lbl_is_use_ins);
 			//
@@ -2441,7 +2441,7 @@ namespace EvviZo
 			this._lbl_disclaimer_page2.Name = "lbl_disclaimer_page2";
 			this._lbl_disclaimer_page2.Size = new Size(120, 20);
 			this._lbl_disclaimer_page2.TabIndex = 192;
-			this._lbl_disclaimer_page2.Text = "disclaimer_page2";
+			this._lbl_disclaimer_page2.Text = "";
 			this._lbl_disclaimer_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_disclaimer_page2);
 			//
@@ -2451,7 +2451,7 @@ namespace EvviZo
 			this._lbl_approval_no_page2.Name = "lbl_approval_no_page2";
 			this._lbl_approval_no_page2.Size = new Size(120, 20);
 			this._lbl_approval_no_page2.TabIndex = 193;
-			this._lbl_approval_no_page2.Text = "approval_no_page2";
+			this._lbl_approval_no_page2.Text = "";
 			this._lbl_approval_no_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_approval_no_page2);
 			//
@@ -2461,7 +2461,7 @@ namespace EvviZo
 			this._lbl_onsetdate_page2.Name = "lbl_onsetdate_page2";
 			this._lbl_onsetdate_page2.Size = new Size(120, 20);
 			this._lbl_onsetdate_page2.TabIndex = 194;
-			this._lbl_onsetdate_page2.Text = "onsetdate_page2";
+			this._lbl_onsetdate_page2.Text = "";
 			this._lbl_onsetdate_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_onsetdate_page2);
 			//
@@ -2471,7 +2471,7 @@ namespace EvviZo
 			this._lbl_ins_terminatedate_page2.Name = "lbl_ins_terminatedate_page2";
 			this._lbl_ins_terminatedate_page2.Size = new Size(120, 20);
 			this._lbl_ins_terminatedate_page2.TabIndex = 195;
-			this._lbl_ins_terminatedate_page2.Text = "ins_terminatedate_page2";
+			this._lbl_ins_terminatedate_page2.Text = "";
 			this._lbl_ins_terminatedate_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_ins_terminatedate_page2);
 			//
@@ -2481,7 +2481,7 @@ namespace EvviZo
 			this._lbl_ins_no_page2.Name = "lbl_ins_no_page2";
 			this._lbl_ins_no_page2.Size = new Size(120, 20);
 			this._lbl_ins_no_page2.TabIndex = 196;
-			this._lbl_ins_no_page2.Text = "ins_no_page2";
+			this._lbl_ins_no_page2.Text = "";
 			this._lbl_ins_no_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_ins_no_page2);
 			//
@@ -2511,7 +2511,7 @@ namespace EvviZo
 			this._lbl_onsetdate_cap_page2.Name = "lbl_onsetdate_cap_page2";
 			this._lbl_onsetdate_cap_page2.Size = new Size(120, 20);
 			this._lbl_onsetdate_cap_page2.TabIndex = 199;
-			this._lbl_onsetdate_cap_page2.Text = "onsetdate_cap_page2";
+			this._lbl_onsetdate_cap_page2.Text = "発症日";
 			this._lbl_onsetdate_cap_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_onsetdate_cap_page2);
 			//
@@ -2591,7 +2591,7 @@ namespace EvviZo
 			this._lbl_inpatient_count_page2.Name = "lbl_inpatient_count_page2";
 			this._lbl_inpatient_count_page2.Size = new Size(120, 20);
 			this._lbl_inpatient_count_page2.TabIndex = 207;
-			this._lbl_inpatient_count_page2.Text = "inpatient_count_page2";
+			this._lbl_inpatient_count_page2.Text = "";
 			this._lbl_inpatient_count_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_inpatient_count_page2);
 			//
@@ -2601,7 +2601,7 @@ namespace EvviZo
 			this._lbl_outpatient_count_page2.Name = "lbl_outpatient_count_page2";
 			this._lbl_outpatient_count_page2.Size = new Size(120, 20);
 			this._lbl_outpatient_count_page2.TabIndex = 208;
-			this._lbl_outpatient_count_page2.Text = "outpatient_count_page2";
+			this._lbl_outpatient_count_page2.Text = "";
 			this._lbl_outpatient_count_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_outpatient_count_page2);
 			//
@@ -2611,7 +2611,7 @@ namespace EvviZo
 			this._lbl_op_count_page2.Name = "lbl_op_count_page2";
 			this._lbl_op_count_page2.Size = new Size(120, 20);
 			this._lbl_op_count_page2.TabIndex = 209;
-			this._lbl_op_count_page2.Text = "op_count_page2";
+			this._lbl_op_count_page2.Text = "";
 			this._lbl_op_count_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_op_count_page2);
 			//
@@ -2621,7 +2621,7 @@ namespace EvviZo
 			this._lbl_ins_planname_page2.Name = "lbl_ins_planname_page2";
 			this._lbl_ins_planname_page2.Size = new Size(120, 20);
 			this._lbl_ins_planname_page2.TabIndex = 210;
-			this._lbl_ins_planname_page2.Text = "ins_planname_page2";
+			this._lbl_ins_planname_page2.Text = "";
 			this._lbl_ins_planname_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_ins_planname_page2);
 			//
@@ -2639,7 +2639,7 @@ namespace EvviZo
 			this._btn_set_today1.Name = "btn_set_today1";
 			this._btn_set_today1.Size = new Size(90, 28);
 			this._btn_set_today1.TabIndex = 212;
-			this._btn_set_today1.Text = "set_today1";
+			this._btn_set_today1.Text = "今日";
 			this._btn_set_today1.UseVisualStyleBackColor = true;
 			this._btn_set_today1.Click += new System.EventHandler(this.btn_set_today1_Click);
 			this.Controls.Add(this._btn_set_today1);
@@ -2650,7 +2650,7 @@ namespace EvviZo
 			this._btn_set_yesterday1.Name = "btn_set_yesterday1";
 			this._btn_set_yesterday1.Size = new Size(90, 28);
 			this._btn_set_yesterday1.TabIndex = 213;
-			this._btn_set_yesterday1.Text = "set_yesterday1";
+			this._btn_set_yesterday1.Text = "昨日";
 			this._btn_set_yesterday1.UseVisualStyleBackColor = true;
 			this._btn_set_yesterday1.Click += new System.EventHandler(this.btn_set_yesterday1_Click);
 			this.Controls.Add(this._btn_set_yesterday1);
@@ -2661,7 +2661,7 @@ namespace EvviZo
 			this._lbl_approval_no_method.Name = "lbl_approval_no_method";
 			this._lbl_approval_no_method.Size = new Size(120, 20);
 			this._lbl_approval_no_method.TabIndex = 214;
-			this._lbl_approval_no_method.Text = "approval_no_method";
+			this._lbl_approval_no_method.Text = "";
 			this._lbl_approval_no_method.AutoSize = false;
 			this.Controls.Add(this._lbl_approval_no_method);
 			//
@@ -2679,7 +2679,7 @@ namespace EvviZo
 			this._rbtn_notuse_ins.Name = "rbtn_notuse_ins";
 			this._rbtn_notuse_ins.Size = new Size(150, 22);
 			this._rbtn_notuse_ins.TabIndex = 216;
-			this._rbtn_notuse_ins.Text = "notuse_ins";
+			this._rbtn_notuse_ins.Text = "保険を使わない";
 			this._rbtn_notuse_ins.AutoSize = false;
 			this.Controls.Add(this._rbtn_notuse_ins);
 			//
@@ -2689,7 +2689,7 @@ namespace EvviZo
 			this._rbtn_use_ins.Name = "rbtn_use_ins";
 			this._rbtn_use_ins.Size = new Size(150, 22);
 			this._rbtn_use_ins.TabIndex = 217;
-			this._rbtn_use_ins.Text = "use_ins";
+			this._rbtn_use_ins.Text = "保険を使う";
 			this._rbtn_use_ins.AutoSize = false;
 			this.Controls.Add(this._rbtn_use_ins);
 			//
@@ -2707,7 +2707,7 @@ namespace EvviZo
 			this._lbl_notice_approval_no.Name = "lbl_notice_approval_no";
 			this._lbl_notice_approval_no.Size = new Size(120, 20);
 			this._lbl_notice_approval_no.TabIndex = 219;
-			this._lbl_notice_approval_no.Text = "notice_approval_no";
+			this._lbl_notice_approval_no.Text = "";
 			this._lbl_notice_approval_no.AutoSize = false;
 			this.Controls.Add(this._lbl_notice_approval_no);
 			//
@@ -2741,7 +2741,7 @@ namespace EvviZo
 			this._lbl_approval_no_method_page2.Name = "lbl_approval_no_method_page2";
 			this._lbl_approval_no_method_page2.Size = new Size(120, 20);
 			this._lbl_approval_no_method_page2.TabIndex = 223;
-			this._lbl_approval_no_method_page2.Text = "approval_no_method_page2";
+			this._lbl_approval_no_method_page2.Text = "";
 			this._lbl_approval_no_method_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_approval_no_method_page2);
 			//
@@ -2759,7 +2759,7 @@ namespace EvviZo
 			this._btn_set_today2.Name = "btn_set_today2";
 			this._btn_set_today2.Size = new Size(90, 28);
 			this._btn_set_today2.TabIndex = 225;
-			this._btn_set_today2.Text = "set_today2";
+			this._btn_set_today2.Text = "今日";
 			this._btn_set_today2.UseVisualStyleBackColor = true;
 			this._btn_set_today2.Click += new System.EventHandler(this.btn_set_today2_Click);
 			this.Controls.Add(this._btn_set_today2);
@@ -2770,7 +2770,7 @@ namespace EvviZo
 			this._btn_set_yesterday2.Name = "btn_set_yesterday2";
 			this._btn_set_yesterday2.Size = new Size(90, 28);
 			this._btn_set_yesterday2.TabIndex = 226;
-			this._btn_set_yesterday2.Text = "set_yesterday2";
+			this._btn_set_yesterday2.Text = "昨日";
 			this._btn_set_yesterday2.UseVisualStyleBackColor = true;
 			this._btn_set_yesterday2.Click += new System.EventHandler(this.btn_set_yesterday2_Click);
 			this.Controls.Add(this._btn_set_yesterday2);
@@ -2819,7 +2819,7 @@ namespace EvviZo
 			this._lbl_expired.Name = "lbl_expired";
 			this._lbl_expired.Size = new Size(120, 20);
 			this._lbl_expired.TabIndex = 231;
-			this._lbl_expired.Text = "expired";
+			this._lbl_expired.Text = "期限切れ";
 			this._lbl_expired.AutoSize = false;
 			this.Controls.Add(this._lbl_expired);
 			//
@@ -2829,7 +2829,7 @@ namespace EvviZo
 			this._lbl_expired_page2.Name = "lbl_expired_page2";
 			this._lbl_expired_page2.Size = new Size(120, 20);
 			this._lbl_expired_page2.TabIndex = 232;
-			this._lbl_expired_page2.Text = "expired_page2";
+			this._lbl_expired_page2.Text = "期限切れ";
 			this._lbl_expired_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_expired_page2);
 			//
@@ -2839,7 +2839,7 @@ namespace EvviZo
 			this._btn_paydate.Name = "btn_paydate";
 			this._btn_paydate.Size = new Size(90, 28);
 			this._btn_paydate.TabIndex = 233;
-			this._btn_paydate.Text = "paydate";
+			this._btn_paydate.Text = "カレンダー";
 			this._btn_paydate.UseVisualStyleBackColor = true;
 			this._btn_paydate.Click += new System.EventHandler(this.btn_paydate_Click);
 			this.Controls.Add(this._btn_paydate);
@@ -2861,7 +2861,7 @@ namespace EvviZo
 			this._lbl_account_date_cap.Name = "lbl_account_date_cap";
 			this._lbl_account_date_cap.Size = new Size(120, 20);
 			this._lbl_account_date_cap.TabIndex = 235;
-			this._lbl_account_date_cap.Text = "account_date_cap";
+			this._lbl_account_date_cap.Text = "会計日";
 			this._lbl_account_date_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_account_date_cap);
 			//
@@ -2876,25 +2876,25 @@ namespace EvviZo
 			// C1DockingTabPage1
 			//
 			this._C1DockingTabPage1.Name = "C1DockingTabPage1";
-			this._C1DockingTabPage1.Text = "C1DockingTabPage1";
+			this._C1DockingTabPage1.Text = "";
 			this._C1DockingTab1.Controls.Add(this._C1DockingTabPage1);
 			//
 			// C1DockingTabPage2
 			//
 			this._C1DockingTabPage2.Name = "C1DockingTabPage2";
-			this._C1DockingTabPage2.Text = "C1DockingTabPage2";
+			this._C1DockingTabPage2.Text = "";
 			this._C1DockingTab1.Controls.Add(this._C1DockingTabPage2);
 			//
 			// C1DockingTabPage3
 			//
 			this._C1DockingTabPage3.Name = "C1DockingTabPage3";
-			this._C1DockingTabPage3.Text = "C1DockingTabPage3";
+			this._C1DockingTabPage3.Text = "";
 			this._C1DockingTab1.Controls.Add(this._C1DockingTabPage3);
 			//
 			// C1DockingTabPage4
 			//
 			this._C1DockingTabPage4.Name = "C1DockingTabPage4";
-			this._C1DockingTabPage4.Text = "C1DockingTabPage4";
+			this._C1DockingTabPage4.Text = "";
 			this._C1DockingTab1.Controls.Add(this._C1DockingTabPage4);
 			//
 			// pnl_deposit_unpaid
@@ -2911,7 +2911,7 @@ namespace EvviZo
 			this._rbtn_deposit_payback.Name = "rbtn_deposit_payback";
 			this._rbtn_deposit_payback.Size = new Size(150, 22);
 			this._rbtn_deposit_payback.TabIndex = 238;
-			this._rbtn_deposit_payback.Text = "deposit_payback";
+			this._rbtn_deposit_payback.Text = "返金";
 			this._rbtn_deposit_payback.AutoSize = false;
 			this.Controls.Add(this._rbtn_deposit_payback);
 			//
@@ -2921,7 +2921,7 @@ namespace EvviZo
 			this._rbtn_deposit.Name = "rbtn_deposit";
 			this._rbtn_deposit.Size = new Size(150, 22);
 			this._rbtn_deposit.TabIndex = 239;
-			this._rbtn_deposit.Text = "deposit";
+			this._rbtn_deposit.Text = "預り";
 			this._rbtn_deposit.AutoSize = false;
 			this.Controls.Add(this._rbtn_deposit);
 			//
@@ -2951,7 +2951,7 @@ namespace EvviZo
 			this._lbl_cap_deposit_withdrawal.Name = "lbl_cap_deposit_withdrawal";
 			this._lbl_cap_deposit_withdrawal.Size = new Size(120, 20);
 			this._lbl_cap_deposit_withdrawal.TabIndex = 242;
-			this._lbl_cap_deposit_withdrawal.Text = "cap_deposit_withdrawal";
+			this._lbl_cap_deposit_withdrawal.Text = "返金・引出";
 			this._lbl_cap_deposit_withdrawal.AutoSize = false;
 			this.Controls.Add(this._lbl_cap_deposit_withdrawal);
 			//
@@ -2971,7 +2971,7 @@ namespace EvviZo
 			this._lbl_payback_withdrawal_consult_name.Name = "lbl_payback_withdrawal_consult_name";
 			this._lbl_payback_withdrawal_consult_name.Size = new Size(120, 20);
 			this._lbl_payback_withdrawal_consult_name.TabIndex = 244;
-			this._lbl_payback_withdrawal_consult_name.Text = "payback_withdrawal_consult_name";
+			this._lbl_payback_withdrawal_consult_name.Text = "";
 			this._lbl_payback_withdrawal_consult_name.AutoSize = false;
 			this.Controls.Add(this._lbl_payback_withdrawal_consult_name);
 			//
@@ -2981,7 +2981,7 @@ namespace EvviZo
 			this._lbl_payback_withdrawal_consult_no.Name = "lbl_payback_withdrawal_consult_no";
 			this._lbl_payback_withdrawal_consult_no.Size = new Size(120, 20);
 			this._lbl_payback_withdrawal_consult_no.TabIndex = 245;
-			this._lbl_payback_withdrawal_consult_no.Text = "payback_withdrawal_consult_no";
+			this._lbl_payback_withdrawal_consult_no.Text = "";
 			this._lbl_payback_withdrawal_consult_no.AutoSize = false;
 			this.Controls.Add(this._lbl_payback_withdrawal_consult_no);
 			//
@@ -3011,7 +3011,7 @@ namespace EvviZo
 			this._btn_payback_withdrawal.Name = "btn_payback_withdrawal";
 			this._btn_payback_withdrawal.Size = new Size(90, 28);
 			this._btn_payback_withdrawal.TabIndex = 248;
-			this._btn_payback_withdrawal.Text = "payback_withdrawal";
+			this._btn_payback_withdrawal.Text = "返金・引出";
 			this._btn_payback_withdrawal.UseVisualStyleBackColor = true;
 			this._btn_payback_withdrawal.Click += new System.EventHandler(this.btn_payback_withdrawal_Click);
 			this.Controls.Add(this._btn_payback_withdrawal);
@@ -3022,7 +3022,7 @@ namespace EvviZo
 			this._rbtn_withdrawal.Name = "rbtn_withdrawal";
 			this._rbtn_withdrawal.Size = new Size(150, 22);
 			this._rbtn_withdrawal.TabIndex = 249;
-			this._rbtn_withdrawal.Text = "withdrawal";
+			this._rbtn_withdrawal.Text = "引出";
 			this._rbtn_withdrawal.AutoSize = false;
 			this.Controls.Add(this._rbtn_withdrawal);
 			//
@@ -3062,7 +3062,7 @@ namespace EvviZo
 			this._lbl_deposit_cap.Name = "lbl_deposit_cap";
 			this._lbl_deposit_cap.Size = new Size(120, 20);
 			this._lbl_deposit_cap.TabIndex = 253;
-			this._lbl_deposit_cap.Text = "deposit_cap";
+			this._lbl_deposit_cap.Text = "預り金";
 			this._lbl_deposit_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_deposit_cap);
 			//
@@ -3072,7 +3072,7 @@ namespace EvviZo
 			this._lbl_deposit_result.Name = "lbl_deposit_result";
 			this._lbl_deposit_result.Size = new Size(120, 20);
 			this._lbl_deposit_result.TabIndex = 254;
-			this._lbl_deposit_result.Text = "deposit_result";
+			this._lbl_deposit_result.Text = "";
 			this._lbl_deposit_result.AutoSize = false;
 			this.Controls.Add(this._lbl_deposit_result);
 			//
@@ -3082,7 +3082,7 @@ namespace EvviZo
 			this._lbl_unpaid_result.Name = "lbl_unpaid_result";
 			this._lbl_unpaid_result.Size = new Size(120, 20);
 			this._lbl_unpaid_result.TabIndex = 255;
-			this._lbl_unpaid_result.Text = "unpaid_result";
+			this._lbl_unpaid_result.Text = "";
 			this._lbl_unpaid_result.AutoSize = false;
 			this.Controls.Add(this._lbl_unpaid_result);
 			//
@@ -3092,7 +3092,7 @@ namespace EvviZo
 			this._lbl_payback_withdrawal_result_cash.Name = "lbl_payback_withdrawal_result_cash";
 			this._lbl_payback_withdrawal_result_cash.Size = new Size(120, 20);
 			this._lbl_payback_withdrawal_result_cash.TabIndex = 256;
-			this._lbl_payback_withdrawal_result_cash.Text = "payback_withdrawal_result_cash";
+			this._lbl_payback_withdrawal_result_cash.Text = "";
 			this._lbl_payback_withdrawal_result_cash.AutoSize = false;
 			this.Controls.Add(this._lbl_payback_withdrawal_result_cash);
 			//
@@ -3102,7 +3102,7 @@ namespace EvviZo
 			this._lbl_payback_withdrawal_result.Name = "lbl_payback_withdrawal_result";
 			this._lbl_payback_withdrawal_result.Size = new Size(120, 20);
 			this._lbl_payback_withdrawal_result.TabIndex = 257;
-			this._lbl_payback_withdrawal_result.Text = "payback_withdrawal_result";
+			this._lbl_payback_withdrawal_result.Text = "";
 			this._lbl_payback_withdrawal_result.AutoSize = false;
 			this.Controls.Add(this._lbl_payback_withdrawal_result);
 			//
@@ -3112,7 +3112,7 @@ namespace EvviZo
 			this._lbl_cap_payback_withdrawal_result.Name = "lbl_cap_payback_withdrawal_result";
 			this._lbl_cap_payback_withdrawal_result.Size = new Size(120, 20);
 			this._lbl_cap_payback_withdrawal_result.TabIndex = 258;
-			this._lbl_cap_payback_withdrawal_result.Text = "cap_payback_withdrawal_result";
+			this._lbl_cap_payback_withdrawal_result.Text = "返金・引出額";
 			this._lbl_cap_payback_withdrawal_result.AutoSize = false;
 			this.Controls.Add(this._lbl_cap_payback_withdrawal_result);
 			//
@@ -3131,7 +3131,7 @@ namespace EvviZo
 			this._btn_payback_withdrawal_date.Name = "btn_payback_withdrawal_date";
 			this._btn_payback_withdrawal_date.Size = new Size(90, 28);
 			this._btn_payback_withdrawal_date.TabIndex = 260;
-			this._btn_payback_withdrawal_date.Text = "payback_withdrawal_date";
+			this._btn_payback_withdrawal_date.Text = "カレンダー";
 			this._btn_payback_withdrawal_date.UseVisualStyleBackColor = true;
 			this._btn_payback_withdrawal_date.Click += new System.EventHandler(this.btn_payback_withdrawal_date_Click);
 			this.Controls.Add(this._btn_payback_withdrawal_date);
@@ -3142,7 +3142,7 @@ namespace EvviZo
 			this._lbl_payback_withdrawal_date.Name = "lbl_payback_withdrawal_date";
 			this._lbl_payback_withdrawal_date.Size = new Size(120, 20);
 			this._lbl_payback_withdrawal_date.TabIndex = 261;
-			this._lbl_payback_withdrawal_date.Text = "payback_withdrawal_date";
+			this._lbl_payback_withdrawal_date.Text = "日付";
 			this._lbl_payback_withdrawal_date.AutoSize = false;
 			this.Controls.Add(this._lbl_payback_withdrawal_date);
 			//
@@ -3180,7 +3180,7 @@ namespace EvviZo
 			this._lbl_unpaid_withdrawal.Name = "lbl_unpaid_withdrawal";
 			this._lbl_unpaid_withdrawal.Size = new Size(120, 20);
 			this._lbl_unpaid_withdrawal.TabIndex = 265;
-			this._lbl_unpaid_withdrawal.Text = "unpaid_withdrawal";
+			this._lbl_unpaid_withdrawal.Text = "";
 			this._lbl_unpaid_withdrawal.AutoSize = false;
 			this.Controls.Add(this._lbl_unpaid_withdrawal);
 			//
@@ -3208,7 +3208,7 @@ namespace EvviZo
 			this._gbx_cashier.Name = "gbx_cashier";
 			this._gbx_cashier.Size = new Size(200, 70);
 			this._gbx_cashier.TabIndex = 268;
-			this._gbx_cashier.Text = "cashier";
+			this._gbx_cashier.Text = "レジ担当";
 			this.Controls.Add(this._gbx_cashier);
 			//
 			// cbbx_cashier
@@ -3233,7 +3233,7 @@ namespace EvviZo
 			this._btn_print_receipt_withdrawal.Name = "btn_print_receipt_withdrawal";
 			this._btn_print_receipt_withdrawal.Size = new Size(90, 28);
 			this._btn_print_receipt_withdrawal.TabIndex = 271;
-			this._btn_print_receipt_withdrawal.Text = "print_receipt_withdrawal";
+			this._btn_print_receipt_withdrawal.Text = "領収書印刷";
 			this._btn_print_receipt_withdrawal.UseVisualStyleBackColor = true;
 			this._btn_print_receipt_withdrawal.Click += new System.EventHandler(this.btn_print_receipt_withdrawal_Click);
 			this.Controls.Add(this._btn_print_receipt_withdrawal);
@@ -3262,7 +3262,7 @@ namespace EvviZo
 			this._gbx_bill.Name = "gbx_bill";
 			this._gbx_bill.Size = new Size(200, 70);
 			this._gbx_bill.TabIndex = 274;
-			this._gbx_bill.Text = "bill";
+			this._gbx_bill.Text = "請求書";
 			this.Controls.Add(this._gbx_bill);
 			//
 			// rbtn_bill_limit_empty
@@ -3271,7 +3271,7 @@ namespace EvviZo
 			this._rbtn_bill_limit_empty.Name = "rbtn_bill_limit_empty";
 			this._rbtn_bill_limit_empty.Size = new Size(150, 22);
 			this._rbtn_bill_limit_empty.TabIndex = 275;
-			this._rbtn_bill_limit_empty.Text = "bill_limit_empty";
+			this._rbtn_bill_limit_empty.Text = "指定なし";
 			this._rbtn_bill_limit_empty.AutoSize = false;
 			this.Controls.Add(this._rbtn_bill_limit_empty);
 			//
@@ -3290,7 +3290,7 @@ namespace EvviZo
 			this._lbl_bank_account_name.Name = "lbl_bank_account_name";
 			this._lbl_bank_account_name.Size = new Size(120, 20);
 			this._lbl_bank_account_name.TabIndex = 277;
-			this._lbl_bank_account_name.Text = "bank_account_name";
+			this._lbl_bank_account_name.Text = "";
 			this._lbl_bank_account_name.AutoSize = false;
 			this.Controls.Add(this._lbl_bank_account_name);
 			//
@@ -3310,7 +3310,7 @@ namespace EvviZo
 			this._lbl_bank_account_no.Name = "lbl_bank_account_no";
 			this._lbl_bank_account_no.Size = new Size(120, 20);
 			this._lbl_bank_account_no.TabIndex = 279;
-			this._lbl_bank_account_no.Text = "bank_account_no";
+			this._lbl_bank_account_no.Text = "";
 			this._lbl_bank_account_no.AutoSize = false;
 			this.Controls.Add(this._lbl_bank_account_no);
 			//
@@ -3330,7 +3330,7 @@ namespace EvviZo
 			this._lbl_bank_name.Name = "lbl_bank_name";
 			this._lbl_bank_name.Size = new Size(120, 20);
 			this._lbl_bank_name.TabIndex = 281;
-			this._lbl_bank_name.Text = "bank_name";
+			this._lbl_bank_name.Text = "";
 			this._lbl_bank_name.AutoSize = false;
 			this.Controls.Add(this._lbl_bank_name);
 			//
@@ -3360,7 +3360,7 @@ namespace EvviZo
 			this._rbtn_bill_limit_nextmonth.Name = "rbtn_bill_limit_nextmonth";
 			this._rbtn_bill_limit_nextmonth.Size = new Size(150, 22);
 			this._rbtn_bill_limit_nextmonth.TabIndex = 284;
-			this._rbtn_bill_limit_nextmonth.Text = "bill_limit_nextmonth";
+			this._rbtn_bill_limit_nextmonth.Text = "翌月末";
 			this._rbtn_bill_limit_nextmonth.AutoSize = false;
 			this.Controls.Add(this._rbtn_bill_limit_nextmonth);
 			//
@@ -3370,7 +3370,7 @@ namespace EvviZo
 			this._btn_print_bill.Name = "btn_print_bill";
 			this._btn_print_bill.Size = new Size(90, 28);
 			this._btn_print_bill.TabIndex = 285;
-			this._btn_print_bill.Text = "print_bill";
+			this._btn_print_bill.Text = "請求書印刷";
 			this._btn_print_bill.UseVisualStyleBackColor = true;
 			this._btn_print_bill.Click += new System.EventHandler(this.btn_print_bill_Click);
 			this.Controls.Add(this._btn_print_bill);
@@ -3381,7 +3381,7 @@ namespace EvviZo
 			this._rbtn_bill_limit_month.Name = "rbtn_bill_limit_month";
 			this._rbtn_bill_limit_month.Size = new Size(150, 22);
 			this._rbtn_bill_limit_month.TabIndex = 286;
-			this._rbtn_bill_limit_month.Text = "bill_limit_month";
+			this._rbtn_bill_limit_month.Text = "当月末";
 			this._rbtn_bill_limit_month.AutoSize = false;
 			this.Controls.Add(this._rbtn_bill_limit_month);
 			//
@@ -3391,7 +3391,7 @@ namespace EvviZo
 			this._btn_bill_limitdate.Name = "btn_bill_limitdate";
 			this._btn_bill_limitdate.Size = new Size(90, 28);
 			this._btn_bill_limitdate.TabIndex = 287;
-			this._btn_bill_limitdate.Text = "bill_limitdate";
+			this._btn_bill_limitdate.Text = "カレンダー";
 			this._btn_bill_limitdate.UseVisualStyleBackColor = true;
 			this._btn_bill_limitdate.Click += new System.EventHandler(this.btn_bill_limitdate_Click);
 			this.Controls.Add(this._btn_bill_limitdate);
@@ -3402,7 +3402,7 @@ namespace EvviZo
 			this._btn_bill_date.Name = "btn_bill_date";
 			this._btn_bill_date.Size = new Size(90, 28);
 			this._btn_bill_date.TabIndex = 288;
-			this._btn_bill_date.Text = "bill_date";
+			this._btn_bill_date.Text = "カレンダー";
 			this._btn_bill_date.UseVisualStyleBackColor = true;
 			this._btn_bill_date.Click += new System.EventHandler(this.btn_bill_date_Click);
 			this.Controls.Add(this._btn_bill_date);
@@ -3516,7 +3516,7 @@ namespace EvviZo
 			this._rbtn_receipt_disp_taxfree.Name = "rbtn_receipt_disp_taxfree";
 			this._rbtn_receipt_disp_taxfree.Size = new Size(150, 22);
 			this._rbtn_receipt_disp_taxfree.TabIndex = 300;
-			this._rbtn_receipt_disp_taxfree.Text = "receipt_disp_taxfree";
+			this._rbtn_receipt_disp_taxfree.Text = "税抜";
 			this._rbtn_receipt_disp_taxfree.AutoSize = false;
 			this.Controls.Add(this._rbtn_receipt_disp_taxfree);
 			//
@@ -3526,7 +3526,7 @@ namespace EvviZo
 			this._rbtn_receipt_disp_include_tax.Name = "rbtn_receipt_disp_include_tax";
 			this._rbtn_receipt_disp_include_tax.Size = new Size(150, 22);
 			this._rbtn_receipt_disp_include_tax.TabIndex = 301;
-			this._rbtn_receipt_disp_include_tax.Text = "receipt_disp_include_tax";
+			this._rbtn_receipt_disp_include_tax.Text = "税込";
 			this._rbtn_receipt_disp_include_tax.AutoSize = false;
 			this.Controls.Add(this._rbtn_receipt_disp_include_tax);
 			//
@@ -3536,7 +3536,7 @@ namespace EvviZo
 			this._rbtn_receipt_disp_with_tax.Name = "rbtn_receipt_disp_with_tax";
 			this._rbtn_receipt_disp_with_tax.Size = new Size(150, 22);
 			this._rbtn_receipt_disp_with_tax.TabIndex = 302;
-			this._rbtn_receipt_disp_with_tax.Text = "receipt_disp_with_tax";
+			this._rbtn_receipt_disp_with_tax.Text = "税額表示";
 			this._rbtn_receipt_disp_with_tax.AutoSize = false;
 			this.Controls.Add(this._rbtn_receipt_disp_with_tax);
 			//
@@ -3546,7 +3546,7 @@ namespace EvviZo
 			this._btn_print_receipt.Name = "btn_print_receipt";
 			this._btn_print_receipt.Size = new Size(90, 28);
 			this._btn_print_receipt.TabIndex = 303;
-			this._btn_print_receipt.Text = "print_receipt";
+			this._btn_print_receipt.Text = "領収書印刷";
 			this._btn_print_receipt.UseVisualStyleBackColor = true;
 			this._btn_print_receipt.Click += new System.EventHandler(this.btn_print_receipt_Click);
 			this.Controls.Add(this._btn_print_receipt);
@@ -3557,7 +3557,7 @@ namespace EvviZo
 			this._btn_receipt_date.Name = "btn_receipt_date";
 			this._btn_receipt_date.Size = new Size(90, 28);
 			this._btn_receipt_date.TabIndex = 304;
-			this._btn_receipt_date.Text = "receipt_date";
+			this._btn_receipt_date.Text = "カレンダー";
 			this._btn_receipt_date.UseVisualStyleBackColor = true;
 			this._btn_receipt_date.Click += new System.EventHandler(this.btn_receipt_date_Click);
 			this.Controls.Add(this._btn_receipt_date);
@@ -3632,7 +3632,7 @@ namespace EvviZo
 			this._lbl_receipt_tax.Name = "lbl_receipt_tax";
 			this._lbl_receipt_tax.Size = new Size(120, 20);
 			this._lbl_receipt_tax.TabIndex = 312;
-			this._lbl_receipt_tax.Text = "receipt_tax";
+			this._lbl_receipt_tax.Text = "";
 			this._lbl_receipt_tax.AutoSize = false;
 			this.Controls.Add(this._lbl_receipt_tax);
 			//
@@ -3642,7 +3642,7 @@ namespace EvviZo
 			this._cap_receipt_tax.Name = "cap_receipt_tax";
 			this._cap_receipt_tax.Size = new Size(120, 20);
 			this._cap_receipt_tax.TabIndex = 313;
-			this._cap_receipt_tax.Text = "cap_receipt_tax";
+			this._cap_receipt_tax.Text = "消費税";
 			this._cap_receipt_tax.AutoSize = false;
 			this.Controls.Add(this._cap_receipt_tax);
 			//
@@ -3652,7 +3652,7 @@ namespace EvviZo
 			this._cap_receipt_subtotal.Name = "cap_receipt_subtotal";
 			this._cap_receipt_subtotal.Size = new Size(120, 20);
 			this._cap_receipt_subtotal.TabIndex = 314;
-			this._cap_receipt_subtotal.Text = "cap_receipt_subtotal";
+			this._cap_receipt_subtotal.Text = "小計";
 			this._cap_receipt_subtotal.AutoSize = false;
 			this.Controls.Add(this._cap_receipt_subtotal);
 			//
@@ -3672,7 +3672,7 @@ namespace EvviZo
 			this._lbl_receipt_subtotal.Name = "lbl_receipt_subtotal";
 			this._lbl_receipt_subtotal.Size = new Size(120, 20);
 			this._lbl_receipt_subtotal.TabIndex = 316;
-			this._lbl_receipt_subtotal.Text = "receipt_subtotal";
+			this._lbl_receipt_subtotal.Text = "";
 			this._lbl_receipt_subtotal.AutoSize = false;
 			this.Controls.Add(this._lbl_receipt_subtotal);
 			//
@@ -3691,7 +3691,7 @@ namespace EvviZo
 			this._cbx_loss_unpaid.Name = "cbx_loss_unpaid";
 			this._cbx_loss_unpaid.Size = new Size(150, 22);
 			this._cbx_loss_unpaid.TabIndex = 318;
-			this._cbx_loss_unpaid.Text = "loss_unpaid";
+			this._cbx_loss_unpaid.Text = "未収金を損金にする";
 			this._cbx_loss_unpaid.AutoSize = false;
 			this._cbx_loss_unpaid.CheckedChanged += new System.EventHandler(this.cbx_loss_unpaid_CheckedChanged);
 			this.Controls.Add(this._cbx_loss_unpaid);
@@ -3730,7 +3730,7 @@ namespace EvviZo
 			this._cbx_userflag2.Name = "cbx_userflag2";
 			this._cbx_userflag2.Size = new Size(150, 22);
 			this._cbx_userflag2.TabIndex = 322;
-			this._cbx_userflag2.Text = "userflag2";
+			this._cbx_userflag2.Text = "ユーザーフラグ2";
 			this._cbx_userflag2.AutoSize = false;
 			this._cbx_userflag2.CheckedChanged += new System.EventHandler(this.Kd);
 			this.Controls.Add(this._cbx_userflag2);
@@ -3741,7 +3741,7 @@ namespace EvviZo
 			this._cbx_userflag1.Name = "cbx_userflag1";
 			this._cbx_userflag1.Size = new Size(150, 22);
 			this._cbx_userflag1.TabIndex = 323;
-			this._cbx_userflag1.Text = "userflag1";
+			this._cbx_userflag1.Text = "ユーザーフラグ1";
 			this._cbx_userflag1.AutoSize = false;
 			this._cbx_userflag1.CheckedChanged += new System.EventHandler(this.KK);
 			this.Controls.Add(this._cbx_userflag1);
@@ -3752,7 +3752,7 @@ namespace EvviZo
 			this._cbx_DEBUG_webapproval.Name = "cbx_DEBUG_webapproval";
 			this._cbx_DEBUG_webapproval.Size = new Size(150, 22);
 			this._cbx_DEBUG_webapproval.TabIndex = 324;
-			this._cbx_DEBUG_webapproval.Text = "DEBUG_webapproval";
+			this._cbx_DEBUG_webapproval.Text = "";
 			this._cbx_DEBUG_webapproval.AutoSize = false;
 			this.Controls.Add(this._cbx_DEBUG_webapproval);
 			//
@@ -3762,7 +3762,7 @@ namespace EvviZo
 			this._lbl_ipet_is_approvaled.Name = "lbl_ipet_is_approvaled";
 			this._lbl_ipet_is_approvaled.Size = new Size(120, 20);
 			this._lbl_ipet_is_approvaled.TabIndex = 325;
-			this._lbl_ipet_is_approvaled.Text = "ipet_is_approvaled";
+			this._lbl_ipet_is_approvaled.Text = "";
 			this._lbl_ipet_is_approvaled.AutoSize = false;
 			this.Controls.Add(this._lbl_ipet_is_approvaled);
 			//
@@ -3798,7 +3798,7 @@ namespace EvviZo
 			this._btn_ltab_speclist.Name = "btn_ltab_speclist";
 			this._btn_ltab_speclist.Size = new Size(90, 28);
 			this._btn_ltab_speclist.TabIndex = 329;
-			this._btn_ltab_speclist.Text = "ltab_speclist";
+			this._btn_ltab_speclist.Text = "明細一覧";
 			this._btn_ltab_speclist.UseVisualStyleBackColor = true;
 			this._btn_ltab_speclist.Click += new System.EventHandler(this.ReturnToSpecList);
 			this.Controls.Add(this._btn_ltab_speclist);
@@ -3809,7 +3809,7 @@ namespace EvviZo
 			this._btn_ltab_account.Name = "btn_ltab_account";
 			this._btn_ltab_account.Size = new Size(90, 28);
 			this._btn_ltab_account.TabIndex = 330;
-			this._btn_ltab_account.Text = "ltab_account";
+			this._btn_ltab_account.Text = "会計";
 			this._btn_ltab_account.UseVisualStyleBackColor = true;
 			this._btn_ltab_account.Click += new System.EventHandler(this.IgnoreEvent);
 			this.Controls.Add(this._btn_ltab_account);
@@ -3841,7 +3841,7 @@ namespace EvviZo
 			this._lbl_title.Name = "lbl_title";
 			this._lbl_title.Size = new Size(120, 20);
 			this._lbl_title.TabIndex = 333;
-			this._lbl_title.Text = "title";
+			this._lbl_title.Text = "会計";
 			this._lbl_title.AutoSize = false;
 			this.Controls.Add(this._lbl_title);
 			//
@@ -3851,7 +3851,7 @@ namespace EvviZo
 			this._btn_unregist.Name = "btn_unregist";
 			this._btn_unregist.Size = new Size(90, 28);
 			this._btn_unregist.TabIndex = 334;
-			this._btn_unregist.Text = "unregist";
+			this._btn_unregist.Text = "未登録";
 			this._btn_unregist.UseVisualStyleBackColor = true;
 			this._btn_unregist.Click += new System.EventHandler(this.btn_unregist_Click);
 			this.Controls.Add(this._btn_unregist);
@@ -3902,7 +3902,7 @@ namespace EvviZo
 			this._lbl_title_taboo.Name = "lbl_title_taboo";
 			this._lbl_title_taboo.Size = new Size(120, 20);
 			this._lbl_title_taboo.TabIndex = 340;
-			this._lbl_title_taboo.Text = "title_taboo";
+			this._lbl_title_taboo.Text = "禁忌";
 			this._lbl_title_taboo.AutoSize = false;
 			this.Controls.Add(this._lbl_title_taboo);
 			//
@@ -3912,7 +3912,7 @@ namespace EvviZo
 			this._lbl_taboo.Name = "lbl_taboo";
 			this._lbl_taboo.Size = new Size(120, 20);
 			this._lbl_taboo.TabIndex = 341;
-			this._lbl_taboo.Text = "taboo";
+			this._lbl_taboo.Text = "";
 			this._lbl_taboo.AutoSize = false;
 			this.Controls.Add(this._lbl_taboo);
 			//
@@ -3922,7 +3922,7 @@ namespace EvviZo
 			this._cbx_unpaid_notpay.Name = "cbx_unpaid_notpay";
 			this._cbx_unpaid_notpay.Size = new Size(150, 22);
 			this._cbx_unpaid_notpay.TabIndex = 342;
-			this._cbx_unpaid_notpay.Text = "unpaid_notpay";
+			this._cbx_unpaid_notpay.Text = "未収金を精算しない";
 			this._cbx_unpaid_notpay.AutoSize = false;
 			this._cbx_unpaid_notpay.CheckedChanged += new System.EventHandler(this.Recalc_Changed);
 			this.Controls.Add(this._cbx_unpaid_notpay);
@@ -3933,7 +3933,7 @@ namespace EvviZo
 			this._lbl_userflag_not_use.Name = "lbl_userflag_not_use";
 			this._lbl_userflag_not_use.Size = new Size(120, 20);
 			this._lbl_userflag_not_use.TabIndex = 343;
-			this._lbl_userflag_not_use.Text = "userflag_not_use";
+			this._lbl_userflag_not_use.Text = "";
 			this._lbl_userflag_not_use.AutoSize = false;
 			this.Controls.Add(this._lbl_userflag_not_use);
 			//
@@ -3943,7 +3943,7 @@ namespace EvviZo
 			this._btn_bill_today.Name = "btn_bill_today";
 			this._btn_bill_today.Size = new Size(90, 28);
 			this._btn_bill_today.TabIndex = 344;
-			this._btn_bill_today.Text = "bill_today";
+			this._btn_bill_today.Text = "今日";
 			this._btn_bill_today.UseVisualStyleBackColor = true;
 			this._btn_bill_today.Click += new System.EventHandler(this.btn_bill_today_Click);
 			this.Controls.Add(this._btn_bill_today);
@@ -3954,7 +3954,7 @@ namespace EvviZo
 			this._btn_receipt.Name = "btn_receipt";
 			this._btn_receipt.Size = new Size(90, 28);
 			this._btn_receipt.TabIndex = 345;
-			this._btn_receipt.Text = "receipt";
+			this._btn_receipt.Text = "領収書";
 			this._btn_receipt.UseVisualStyleBackColor = true;
 			this._btn_receipt.Click += new System.EventHandler(this.btn_print_receipt_Click);
 			this.Controls.Add(this._btn_receipt);
@@ -3965,7 +3965,7 @@ namespace EvviZo
 			this._btn_dummy.Name = "btn_dummy";
 			this._btn_dummy.Size = new Size(90, 28);
 			this._btn_dummy.TabIndex = 346;
-			this._btn_dummy.Text = "dummy";
+			this._btn_dummy.Text = "";
 			this._btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_dummy);
 			//
@@ -3975,7 +3975,7 @@ namespace EvviZo
 			this._lbl_discount.Name = "lbl_discount";
 			this._lbl_discount.Size = new Size(120, 20);
 			this._lbl_discount.TabIndex = 347;
-			this._lbl_discount.Text = "discount";
+			this._lbl_discount.Text = "値引";
 			this._lbl_discount.AutoSize = false;
 			this.Controls.Add(this._lbl_discount);
 			//
@@ -3985,7 +3985,7 @@ namespace EvviZo
 			this._btn_change_discount_by_spec.Name = "btn_change_discount_by_spec";
 			this._btn_change_discount_by_spec.Size = new Size(90, 28);
 			this._btn_change_discount_by_spec.TabIndex = 348;
-			this._btn_change_discount_by_spec.Text = "change_discount_by_spec";
+			this._btn_change_discount_by_spec.Text = "明細書ごとの値引";
 			this._btn_change_discount_by_spec.UseVisualStyleBackColor = true;
 			this._btn_change_discount_by_spec.Click += new System.EventHandler(this.btn_change_discountmethod_Click);
 			this.Controls.Add(this._btn_change_discount_by_spec);
@@ -4038,7 +4038,7 @@ namespace EvviZo
 			this._lbl_ipet_is_approvaled_page2.Name = "lbl_ipet_is_approvaled_page2";
 			this._lbl_ipet_is_approvaled_page2.Size = new Size(120, 20);
 			this._lbl_ipet_is_approvaled_page2.TabIndex = 354;
-			this._lbl_ipet_is_approvaled_page2.Text = "ipet_is_approvaled_page2";
+			this._lbl_ipet_is_approvaled_page2.Text = "";
 			this._lbl_ipet_is_approvaled_page2.AutoSize = false;
 			this.Controls.Add(this._lbl_ipet_is_approvaled_page2);
 			//
@@ -4048,7 +4048,7 @@ namespace EvviZo
 			this._btn_dummy_frm.Name = "btn_dummy_frm";
 			this._btn_dummy_frm.Size = new Size(90, 28);
 			this._btn_dummy_frm.TabIndex = 355;
-			this._btn_dummy_frm.Text = "dummy_frm";
+			this._btn_dummy_frm.Text = "";
 			this._btn_dummy_frm.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_dummy_frm);
 			//
@@ -4058,7 +4058,7 @@ namespace EvviZo
 			this._lbl_specsheet_ins_not_use.Name = "lbl_specsheet_ins_not_use";
 			this._lbl_specsheet_ins_not_use.Size = new Size(120, 20);
 			this._lbl_specsheet_ins_not_use.TabIndex = 356;
-			this._lbl_specsheet_ins_not_use.Text = "specsheet_ins_not_use";
+			this._lbl_specsheet_ins_not_use.Text = "保険不使用";
 			this._lbl_specsheet_ins_not_use.AutoSize = false;
 			this.Controls.Add(this._lbl_specsheet_ins_not_use);
 			//
@@ -4068,7 +4068,7 @@ namespace EvviZo
 			this._btn_ryokin_disp_type.Name = "btn_ryokin_disp_type";
 			this._btn_ryokin_disp_type.Size = new Size(90, 28);
 			this._btn_ryokin_disp_type.TabIndex = 357;
-			this._btn_ryokin_disp_type.Text = "ryokin_disp_type";
+			this._btn_ryokin_disp_type.Text = "料金表示";
 			this._btn_ryokin_disp_type.UseVisualStyleBackColor = true;
 			this._btn_ryokin_disp_type.Click += new System.EventHandler(this.cmd_shwy_Click);
 			this.Controls.Add(this._btn_ryokin_disp_type);
@@ -4079,7 +4079,7 @@ namespace EvviZo
 			this._lbl_ryokin_disp_type.Name = "lbl_ryokin_disp_type";
 			this._lbl_ryokin_disp_type.Size = new Size(120, 20);
 			this._lbl_ryokin_disp_type.TabIndex = 358;
-			this._lbl_ryokin_disp_type.Text = "ryokin_disp_type";
+			this._lbl_ryokin_disp_type.Text = "";
 			this._lbl_ryokin_disp_type.AutoSize = false;
 			this.Controls.Add(this._lbl_ryokin_disp_type);
 			//
@@ -4105,7 +4105,7 @@ namespace EvviZo
 			this._cbx_deposit_card.Name = "cbx_deposit_card";
 			this._cbx_deposit_card.Size = new Size(150, 22);
 			this._cbx_deposit_card.TabIndex = 361;
-			this._cbx_deposit_card.Text = "deposit_card";
+			this._cbx_deposit_card.Text = "カード";
 			this._cbx_deposit_card.AutoSize = false;
 			this.Controls.Add(this._cbx_deposit_card);
 			//
@@ -4115,7 +4115,7 @@ namespace EvviZo
 			this._btn_consult_date_next.Name = "btn_consult_date_next";
 			this._btn_consult_date_next.Size = new Size(90, 28);
 			this._btn_consult_date_next.TabIndex = 362;
-			this._btn_consult_date_next.Text = "consult_date_next";
+			this._btn_consult_date_next.Text = "翌日";
 			this._btn_consult_date_next.UseVisualStyleBackColor = true;
 			this._btn_consult_date_next.Click += new System.EventHandler(this.btn_consult_date_next_Click);
 			this.Controls.Add(this._btn_consult_date_next);
@@ -4126,7 +4126,7 @@ namespace EvviZo
 			this._btn_consult_date_prev.Name = "btn_consult_date_prev";
 			this._btn_consult_date_prev.Size = new Size(90, 28);
 			this._btn_consult_date_prev.TabIndex = 363;
-			this._btn_consult_date_prev.Text = "consult_date_prev";
+			this._btn_consult_date_prev.Text = "前日";
 			this._btn_consult_date_prev.UseVisualStyleBackColor = true;
 			this._btn_consult_date_prev.Click += new System.EventHandler(this.btn_consult_date_prev_Click);
 			this.Controls.Add(this._btn_consult_date_prev);
@@ -4137,7 +4137,7 @@ namespace EvviZo
 			this._btn_sort_spec_detail.Name = "btn_sort_spec_detail";
 			this._btn_sort_spec_detail.Size = new Size(90, 28);
 			this._btn_sort_spec_detail.TabIndex = 364;
-			this._btn_sort_spec_detail.Text = "sort_spec_detail";
+			this._btn_sort_spec_detail.Text = "並べ替え";
 			this._btn_sort_spec_detail.UseVisualStyleBackColor = true;
 			this._btn_sort_spec_detail.Click += new System.EventHandler(this.btn_sort_spec_detail_Click);
 			this.Controls.Add(this._btn_sort_spec_detail);
@@ -4165,7 +4165,7 @@ namespace EvviZo
 			this._lbl_pt.Name = "lbl_pt";
 			this._lbl_pt.Size = new Size(120, 20);
 			this._lbl_pt.TabIndex = 367;
-			this._lbl_pt.Text = "pt";
+			this._lbl_pt.Text = "ポイント";
 			this._lbl_pt.AutoSize = false;
 			this.Controls.Add(this._lbl_pt);
 			//
@@ -4175,7 +4175,7 @@ namespace EvviZo
 			this._btn_do_last_diag_anicom_ipet.Name = "btn_do_last_diag_anicom_ipet";
 			this._btn_do_last_diag_anicom_ipet.Size = new Size(90, 28);
 			this._btn_do_last_diag_anicom_ipet.TabIndex = 368;
-			this._btn_do_last_diag_anicom_ipet.Text = "do_last_diag_anicom_ipet";
+			this._btn_do_last_diag_anicom_ipet.Text = "前回病名";
 			this._btn_do_last_diag_anicom_ipet.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_do_last_diag_anicom_ipet);
 			//
@@ -4185,7 +4185,7 @@ namespace EvviZo
 			this._btn_do_last_diag2_pf.Name = "btn_do_last_diag2_pf";
 			this._btn_do_last_diag2_pf.Size = new Size(90, 28);
 			this._btn_do_last_diag2_pf.TabIndex = 369;
-			this._btn_do_last_diag2_pf.Text = "do_last_diag2_pf";
+			this._btn_do_last_diag2_pf.Text = "前回病名";
 			this._btn_do_last_diag2_pf.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_do_last_diag2_pf);
 			//
@@ -4195,7 +4195,7 @@ namespace EvviZo
 			this._btn_do_last_diag1_pf.Name = "btn_do_last_diag1_pf";
 			this._btn_do_last_diag1_pf.Size = new Size(90, 28);
 			this._btn_do_last_diag1_pf.TabIndex = 370;
-			this._btn_do_last_diag1_pf.Text = "do_last_diag1_pf";
+			this._btn_do_last_diag1_pf.Text = "前回病名";
 			this._btn_do_last_diag1_pf.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_do_last_diag1_pf);
 			//
@@ -4205,7 +4205,7 @@ namespace EvviZo
 			this._btn_attending_default_page1.Name = "btn_attending_default_page1";
 			this._btn_attending_default_page1.Size = new Size(90, 28);
 			this._btn_attending_default_page1.TabIndex = 371;
-			this._btn_attending_default_page1.Text = "attending_default_page1";
+			this._btn_attending_default_page1.Text = "既定の担当医";
 			this._btn_attending_default_page1.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_attending_default_page1);
 			//
@@ -4215,7 +4215,7 @@ namespace EvviZo
 			this._btn_cashier_default.Name = "btn_cashier_default";
 			this._btn_cashier_default.Size = new Size(90, 28);
 			this._btn_cashier_default.TabIndex = 372;
-			this._btn_cashier_default.Text = "cashier_default";
+			this._btn_cashier_default.Text = "既定のレジ担当";
 			this._btn_cashier_default.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_cashier_default);
 			//
@@ -4241,7 +4241,7 @@ namespace EvviZo
 			this._lbl_subdisplay_R4.Name = "lbl_subdisplay_R4";
 			this._lbl_subdisplay_R4.Size = new Size(120, 20);
 			this._lbl_subdisplay_R4.TabIndex = 375;
-			this._lbl_subdisplay_R4.Text = "subdisplay_R4";
+			this._lbl_subdisplay_R4.Text = "";
 			this._lbl_subdisplay_R4.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_R4);
 			//
@@ -4251,7 +4251,7 @@ namespace EvviZo
 			this._lbl_subdisplay_R3.Name = "lbl_subdisplay_R3";
 			this._lbl_subdisplay_R3.Size = new Size(120, 20);
 			this._lbl_subdisplay_R3.TabIndex = 376;
-			this._lbl_subdisplay_R3.Text = "subdisplay_R3";
+			this._lbl_subdisplay_R3.Text = "";
 			this._lbl_subdisplay_R3.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_R3);
 			//
@@ -4261,7 +4261,7 @@ namespace EvviZo
 			this._lbl_subdisplay_R2.Name = "lbl_subdisplay_R2";
 			this._lbl_subdisplay_R2.Size = new Size(120, 20);
 			this._lbl_subdisplay_R2.TabIndex = 377;
-			this._lbl_subdisplay_R2.Text = "subdisplay_R2";
+			this._lbl_subdisplay_R2.Text = "";
 			this._lbl_subdisplay_R2.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_R2);
 			//
@@ -4271,7 +4271,7 @@ namespace EvviZo
 			this._lbl_subdisplay_R1.Name = "lbl_subdisplay_R1";
 			this._lbl_subdisplay_R1.Size = new Size(120, 20);
 			this._lbl_subdisplay_R1.TabIndex = 378;
-			this._lbl_subdisplay_R1.Text = "subdisplay_R1";
+			this._lbl_subdisplay_R1.Text = "";
 			this._lbl_subdisplay_R1.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_R1);
 			//
@@ -4281,7 +4281,7 @@ namespace EvviZo
 			this._lbl_subdisplay_L4.Name = "lbl_subdisplay_L4";
 			this._lbl_subdisplay_L4.Size = new Size(120, 20);
 			this._lbl_subdisplay_L4.TabIndex = 379;
-			this._lbl_subdisplay_L4.Text = "subdisplay_L4";
+			this._lbl_subdisplay_L4.Text = "";
 			this._lbl_subdisplay_L4.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_L4);
 			//
@@ -4291,7 +4291,7 @@ namespace EvviZo
 			this._lbl_subdisplay_L3.Name = "lbl_subdisplay_L3";
 			this._lbl_subdisplay_L3.Size = new Size(120, 20);
 			this._lbl_subdisplay_L3.TabIndex = 380;
-			this._lbl_subdisplay_L3.Text = "subdisplay_L3";
+			this._lbl_subdisplay_L3.Text = "";
 			this._lbl_subdisplay_L3.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_L3);
 			//
@@ -4301,7 +4301,7 @@ namespace EvviZo
 			this._lbl_subdisplay_L2.Name = "lbl_subdisplay_L2";
 			this._lbl_subdisplay_L2.Size = new Size(120, 20);
 			this._lbl_subdisplay_L2.TabIndex = 381;
-			this._lbl_subdisplay_L2.Text = "subdisplay_L2";
+			this._lbl_subdisplay_L2.Text = "";
 			this._lbl_subdisplay_L2.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_L2);
 			//
@@ -4311,7 +4311,7 @@ namespace EvviZo
 			this._lbl_subdisplay_L1.Name = "lbl_subdisplay_L1";
 			this._lbl_subdisplay_L1.Size = new Size(120, 20);
 			this._lbl_subdisplay_L1.TabIndex = 382;
-			this._lbl_subdisplay_L1.Text = "subdisplay_L1";
+			this._lbl_subdisplay_L1.Text = "";
 			this._lbl_subdisplay_L1.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_L1);
 			//
@@ -4339,7 +4339,7 @@ namespace EvviZo
 			this._lbl_subdisplay_calc_change.Name = "lbl_subdisplay_calc_change";
 			this._lbl_subdisplay_calc_change.Size = new Size(120, 20);
 			this._lbl_subdisplay_calc_change.TabIndex = 385;
-			this._lbl_subdisplay_calc_change.Text = "subdisplay_calc_change";
+			this._lbl_subdisplay_calc_change.Text = "";
 			this._lbl_subdisplay_calc_change.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_calc_change);
 			//
@@ -4359,7 +4359,7 @@ namespace EvviZo
 			this._lbl_subdisplay_calc_receive.Name = "lbl_subdisplay_calc_receive";
 			this._lbl_subdisplay_calc_receive.Size = new Size(120, 20);
 			this._lbl_subdisplay_calc_receive.TabIndex = 387;
-			this._lbl_subdisplay_calc_receive.Text = "subdisplay_calc_receive";
+			this._lbl_subdisplay_calc_receive.Text = "";
 			this._lbl_subdisplay_calc_receive.AutoSize = false;
 			this.Controls.Add(this._lbl_subdisplay_calc_receive);
 			//
@@ -4387,7 +4387,7 @@ namespace EvviZo
 			this._cbx_multi_auto_print.Name = "cbx_multi_auto_print";
 			this._cbx_multi_auto_print.Size = new Size(150, 22);
 			this._cbx_multi_auto_print.TabIndex = 390;
-			this._cbx_multi_auto_print.Text = "multi_auto_print";
+			this._cbx_multi_auto_print.Text = "自動印刷";
 			this._cbx_multi_auto_print.AutoSize = false;
 			this.Controls.Add(this._cbx_multi_auto_print);
 			//
@@ -4423,7 +4423,7 @@ namespace EvviZo
 			this._gbx_multi_ins.Name = "gbx_multi_ins";
 			this._gbx_multi_ins.Size = new Size(200, 70);
 			this._gbx_multi_ins.TabIndex = 394;
-			this._gbx_multi_ins.Text = "multi_ins";
+			this._gbx_multi_ins.Text = "保険";
 			this.Controls.Add(this._gbx_multi_ins);
 			//
 			// lbl_multi_sum_copayment
@@ -4432,7 +4432,7 @@ namespace EvviZo
 			this._lbl_multi_sum_copayment.Name = "lbl_multi_sum_copayment";
 			this._lbl_multi_sum_copayment.Size = new Size(120, 20);
 			this._lbl_multi_sum_copayment.TabIndex = 395;
-			this._lbl_multi_sum_copayment.Text = "multi_sum_copayment";
+			this._lbl_multi_sum_copayment.Text = "";
 			this._lbl_multi_sum_copayment.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_sum_copayment);
 			//
@@ -4442,7 +4442,7 @@ namespace EvviZo
 			this._lbl_multi_sum_inspayment.Name = "lbl_multi_sum_inspayment";
 			this._lbl_multi_sum_inspayment.Size = new Size(120, 20);
 			this._lbl_multi_sum_inspayment.TabIndex = 396;
-			this._lbl_multi_sum_inspayment.Text = "multi_sum_inspayment";
+			this._lbl_multi_sum_inspayment.Text = "";
 			this._lbl_multi_sum_inspayment.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_sum_inspayment);
 			//
@@ -4472,7 +4472,7 @@ namespace EvviZo
 			this._lbl_multi_payment_result.Name = "lbl_multi_payment_result";
 			this._lbl_multi_payment_result.Size = new Size(120, 20);
 			this._lbl_multi_payment_result.TabIndex = 399;
-			this._lbl_multi_payment_result.Text = "multi_payment_result";
+			this._lbl_multi_payment_result.Text = "";
 			this._lbl_multi_payment_result.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_result);
 			//
@@ -4482,7 +4482,7 @@ namespace EvviZo
 			this._lbl_multi_payment_result_cap.Name = "lbl_multi_payment_result_cap";
 			this._lbl_multi_payment_result_cap.Size = new Size(120, 20);
 			this._lbl_multi_payment_result_cap.TabIndex = 400;
-			this._lbl_multi_payment_result_cap.Text = "multi_payment_result_cap";
+			this._lbl_multi_payment_result_cap.Text = "入金額";
 			this._lbl_multi_payment_result_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_result_cap);
 			//
@@ -4510,7 +4510,7 @@ namespace EvviZo
 			this._lbl_multi_bill_result_cap.Name = "lbl_multi_bill_result_cap";
 			this._lbl_multi_bill_result_cap.Size = new Size(120, 20);
 			this._lbl_multi_bill_result_cap.TabIndex = 403;
-			this._lbl_multi_bill_result_cap.Text = "multi_bill_result_cap";
+			this._lbl_multi_bill_result_cap.Text = "請求額";
 			this._lbl_multi_bill_result_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_bill_result_cap);
 			//
@@ -4520,7 +4520,7 @@ namespace EvviZo
 			this._lbl_multi_charge_line.Name = "lbl_multi_charge_line";
 			this._lbl_multi_charge_line.Size = new Size(120, 20);
 			this._lbl_multi_charge_line.TabIndex = 404;
-			this._lbl_multi_charge_line.Text = "multi_charge_line";
+			this._lbl_multi_charge_line.Text = "";
 			this._lbl_multi_charge_line.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_charge_line);
 			//
@@ -4530,7 +4530,7 @@ namespace EvviZo
 			this._lbl_multi_bill_result.Name = "lbl_multi_bill_result";
 			this._lbl_multi_bill_result.Size = new Size(120, 20);
 			this._lbl_multi_bill_result.TabIndex = 405;
-			this._lbl_multi_bill_result.Text = "multi_bill_result";
+			this._lbl_multi_bill_result.Text = "";
 			this._lbl_multi_bill_result.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_bill_result);
 			//
@@ -4540,7 +4540,7 @@ namespace EvviZo
 			this._lbl_multi_remain_result.Name = "lbl_multi_remain_result";
 			this._lbl_multi_remain_result.Size = new Size(120, 20);
 			this._lbl_multi_remain_result.TabIndex = 406;
-			this._lbl_multi_remain_result.Text = "multi_remain_result";
+			this._lbl_multi_remain_result.Text = "";
 			this._lbl_multi_remain_result.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_remain_result);
 			//
@@ -4568,7 +4568,7 @@ namespace EvviZo
 			this._lbl_multi_sum_total.Name = "lbl_multi_sum_total";
 			this._lbl_multi_sum_total.Size = new Size(120, 20);
 			this._lbl_multi_sum_total.TabIndex = 409;
-			this._lbl_multi_sum_total.Text = "multi_sum_total";
+			this._lbl_multi_sum_total.Text = "";
 			this._lbl_multi_sum_total.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_sum_total);
 			//
@@ -4605,7 +4605,7 @@ namespace EvviZo
 			this._lbl_multi_pt.Name = "lbl_multi_pt";
 			this._lbl_multi_pt.Size = new Size(120, 20);
 			this._lbl_multi_pt.TabIndex = 413;
-			this._lbl_multi_pt.Text = "multi_pt";
+			this._lbl_multi_pt.Text = "ポイント";
 			this._lbl_multi_pt.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_pt);
 			//
@@ -4615,7 +4615,7 @@ namespace EvviZo
 			this._btn_multi_point.Name = "btn_multi_point";
 			this._btn_multi_point.Size = new Size(90, 28);
 			this._btn_multi_point.TabIndex = 414;
-			this._btn_multi_point.Text = "multi_point";
+			this._btn_multi_point.Text = "ポイント";
 			this._btn_multi_point.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_point);
 			//
@@ -4625,7 +4625,7 @@ namespace EvviZo
 			this._btn_multi_dummy.Name = "btn_multi_dummy";
 			this._btn_multi_dummy.Size = new Size(90, 28);
 			this._btn_multi_dummy.TabIndex = 415;
-			this._btn_multi_dummy.Text = "multi_dummy";
+			this._btn_multi_dummy.Text = "";
 			this._btn_multi_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_dummy);
 			//
@@ -4635,7 +4635,7 @@ namespace EvviZo
 			this._cbx_multi_userflag2.Name = "cbx_multi_userflag2";
 			this._cbx_multi_userflag2.Size = new Size(150, 22);
 			this._cbx_multi_userflag2.TabIndex = 416;
-			this._cbx_multi_userflag2.Text = "multi_userflag2";
+			this._cbx_multi_userflag2.Text = "ユーザーフラグ2";
 			this._cbx_multi_userflag2.AutoSize = false;
 			this.Controls.Add(this._cbx_multi_userflag2);
 			//
@@ -4645,7 +4645,7 @@ namespace EvviZo
 			this._cbx_multi_userflag1.Name = "cbx_multi_userflag1";
 			this._cbx_multi_userflag1.Size = new Size(150, 22);
 			this._cbx_multi_userflag1.TabIndex = 417;
-			this._cbx_multi_userflag1.Text = "multi_userflag1";
+			this._cbx_multi_userflag1.Text = "ユーザーフラグ1";
 			this._cbx_multi_userflag1.AutoSize = false;
 			this.Controls.Add(this._cbx_multi_userflag1);
 			//
@@ -4655,7 +4655,7 @@ namespace EvviZo
 			this._lbl_multi_userflag_not_use.Name = "lbl_multi_userflag_not_use";
 			this._lbl_multi_userflag_not_use.Size = new Size(120, 20);
 			this._lbl_multi_userflag_not_use.TabIndex = 418;
-			this._lbl_multi_userflag_not_use.Text = "multi_userflag_not_use";
+			this._lbl_multi_userflag_not_use.Text = "";
 			this._lbl_multi_userflag_not_use.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_userflag_not_use);
 			//
@@ -4673,7 +4673,7 @@ namespace EvviZo
 			this._lbl_multi_account_date_cap.Name = "lbl_multi_account_date_cap";
 			this._lbl_multi_account_date_cap.Size = new Size(120, 20);
 			this._lbl_multi_account_date_cap.TabIndex = 420;
-			this._lbl_multi_account_date_cap.Text = "multi_account_date_cap";
+			this._lbl_multi_account_date_cap.Text = "会計日";
 			this._lbl_multi_account_date_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_account_date_cap);
 			//
@@ -4683,7 +4683,7 @@ namespace EvviZo
 			this._btn_multi_paydate.Name = "btn_multi_paydate";
 			this._btn_multi_paydate.Size = new Size(90, 28);
 			this._btn_multi_paydate.TabIndex = 421;
-			this._btn_multi_paydate.Text = "multi_paydate";
+			this._btn_multi_paydate.Text = "カレンダー";
 			this._btn_multi_paydate.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_paydate);
 			//
@@ -4703,7 +4703,7 @@ namespace EvviZo
 			this._btn_multi_pay.Name = "btn_multi_pay";
 			this._btn_multi_pay.Size = new Size(90, 28);
 			this._btn_multi_pay.TabIndex = 423;
-			this._btn_multi_pay.Text = "multi_pay";
+			this._btn_multi_pay.Text = "精算";
 			this._btn_multi_pay.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_pay);
 			//
@@ -4723,7 +4723,7 @@ namespace EvviZo
 			this._btn_multi_print_specsheet.Name = "btn_multi_print_specsheet";
 			this._btn_multi_print_specsheet.Size = new Size(90, 28);
 			this._btn_multi_print_specsheet.TabIndex = 425;
-			this._btn_multi_print_specsheet.Text = "multi_print_specsheet";
+			this._btn_multi_print_specsheet.Text = "明細書印刷";
 			this._btn_multi_print_specsheet.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_print_specsheet);
 			//
@@ -4751,7 +4751,7 @@ namespace EvviZo
 			this._lbl_multi_close_paymentedit.Name = "lbl_multi_close_paymentedit";
 			this._lbl_multi_close_paymentedit.Size = new Size(120, 20);
 			this._lbl_multi_close_paymentedit.TabIndex = 428;
-			this._lbl_multi_close_paymentedit.Text = "multi_close_paymentedit";
+			this._lbl_multi_close_paymentedit.Text = "閉じる";
 			this._lbl_multi_close_paymentedit.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_close_paymentedit);
 			//
@@ -4761,7 +4761,7 @@ namespace EvviZo
 			this._gbx_multi_paymentterm.Name = "gbx_multi_paymentterm";
 			this._gbx_multi_paymentterm.Size = new Size(200, 70);
 			this._gbx_multi_paymentterm.TabIndex = 429;
-			this._gbx_multi_paymentterm.Text = "multi_paymentterm";
+			this._gbx_multi_paymentterm.Text = "支払方法";
 			this.Controls.Add(this._gbx_multi_paymentterm);
 			//
 			// rbtn_multi_payment_creditcardall
@@ -4770,7 +4770,7 @@ namespace EvviZo
 			this._rbtn_multi_payment_creditcardall.Name = "rbtn_multi_payment_creditcardall";
 			this._rbtn_multi_payment_creditcardall.Size = new Size(150, 22);
 			this._rbtn_multi_payment_creditcardall.TabIndex = 430;
-			this._rbtn_multi_payment_creditcardall.Text = "multi_payment_creditcardall";
+			this._rbtn_multi_payment_creditcardall.Text = "全額カード";
 			this._rbtn_multi_payment_creditcardall.AutoSize = false;
 			this.Controls.Add(this._rbtn_multi_payment_creditcardall);
 			//
@@ -4788,7 +4788,7 @@ namespace EvviZo
 			this._rbtn_multi_payment_cashall.Name = "rbtn_multi_payment_cashall";
 			this._rbtn_multi_payment_cashall.Size = new Size(150, 22);
 			this._rbtn_multi_payment_cashall.TabIndex = 432;
-			this._rbtn_multi_payment_cashall.Text = "multi_payment_cashall";
+			this._rbtn_multi_payment_cashall.Text = "全額現金";
 			this._rbtn_multi_payment_cashall.AutoSize = false;
 			this.Controls.Add(this._rbtn_multi_payment_cashall);
 			//
@@ -4798,7 +4798,7 @@ namespace EvviZo
 			this._rbtn_multi_payment_none.Name = "rbtn_multi_payment_none";
 			this._rbtn_multi_payment_none.Size = new Size(150, 22);
 			this._rbtn_multi_payment_none.TabIndex = 433;
-			this._rbtn_multi_payment_none.Text = "multi_payment_none";
+			this._rbtn_multi_payment_none.Text = "支払なし";
 			this._rbtn_multi_payment_none.AutoSize = false;
 			this.Controls.Add(this._rbtn_multi_payment_none);
 			//
@@ -4826,7 +4826,7 @@ namespace EvviZo
 			this._lbl_multi_open_depositedit.Name = "lbl_multi_open_depositedit";
 			this._lbl_multi_open_depositedit.Size = new Size(120, 20);
 			this._lbl_multi_open_depositedit.TabIndex = 436;
-			this._lbl_multi_open_depositedit.Text = "multi_open_depositedit";
+			this._lbl_multi_open_depositedit.Text = "変更";
 			this._lbl_multi_open_depositedit.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_open_depositedit);
 			//
@@ -4836,7 +4836,7 @@ namespace EvviZo
 			this._lbl_multi_deposit_apply.Name = "lbl_multi_deposit_apply";
 			this._lbl_multi_deposit_apply.Size = new Size(120, 20);
 			this._lbl_multi_deposit_apply.TabIndex = 437;
-			this._lbl_multi_deposit_apply.Text = "multi_deposit_apply";
+			this._lbl_multi_deposit_apply.Text = "預り金使用";
 			this._lbl_multi_deposit_apply.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_deposit_apply);
 			//
@@ -4864,7 +4864,7 @@ namespace EvviZo
 			this._lbl_multi_close_depositedit.Name = "lbl_multi_close_depositedit";
 			this._lbl_multi_close_depositedit.Size = new Size(120, 20);
 			this._lbl_multi_close_depositedit.TabIndex = 440;
-			this._lbl_multi_close_depositedit.Text = "multi_close_depositedit";
+			this._lbl_multi_close_depositedit.Text = "閉じる";
 			this._lbl_multi_close_depositedit.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_close_depositedit);
 			//
@@ -4884,7 +4884,7 @@ namespace EvviZo
 			this._gbx_multi_deposit.Name = "gbx_multi_deposit";
 			this._gbx_multi_deposit.Size = new Size(200, 70);
 			this._gbx_multi_deposit.TabIndex = 442;
-			this._gbx_multi_deposit.Text = "multi_deposit";
+			this._gbx_multi_deposit.Text = "預り金";
 			this.Controls.Add(this._gbx_multi_deposit);
 			//
 			// rbtn_multi_deposit_payoff
@@ -4893,7 +4893,7 @@ namespace EvviZo
 			this._rbtn_multi_deposit_payoff.Name = "rbtn_multi_deposit_payoff";
 			this._rbtn_multi_deposit_payoff.Size = new Size(150, 22);
 			this._rbtn_multi_deposit_payoff.TabIndex = 443;
-			this._rbtn_multi_deposit_payoff.Text = "multi_deposit_payoff";
+			this._rbtn_multi_deposit_payoff.Text = "全額使用";
 			this._rbtn_multi_deposit_payoff.AutoSize = false;
 			this.Controls.Add(this._rbtn_multi_deposit_payoff);
 			//
@@ -4903,7 +4903,7 @@ namespace EvviZo
 			this._rbtn_multi_deposit_usepart.Name = "rbtn_multi_deposit_usepart";
 			this._rbtn_multi_deposit_usepart.Size = new Size(150, 22);
 			this._rbtn_multi_deposit_usepart.TabIndex = 444;
-			this._rbtn_multi_deposit_usepart.Text = "multi_deposit_usepart";
+			this._rbtn_multi_deposit_usepart.Text = "一部使用";
 			this._rbtn_multi_deposit_usepart.AutoSize = false;
 			this.Controls.Add(this._rbtn_multi_deposit_usepart);
 			//
@@ -4913,7 +4913,7 @@ namespace EvviZo
 			this._rbtn_multi_deposit_none_use.Name = "rbtn_multi_deposit_none_use";
 			this._rbtn_multi_deposit_none_use.Size = new Size(150, 22);
 			this._rbtn_multi_deposit_none_use.TabIndex = 445;
-			this._rbtn_multi_deposit_none_use.Text = "multi_deposit_none_use";
+			this._rbtn_multi_deposit_none_use.Text = "使用しない";
 			this._rbtn_multi_deposit_none_use.AutoSize = false;
 			this.Controls.Add(this._rbtn_multi_deposit_none_use);
 			//
@@ -4931,7 +4931,7 @@ namespace EvviZo
 			this._lbl_multi_deposit_total.Name = "lbl_multi_deposit_total";
 			this._lbl_multi_deposit_total.Size = new Size(120, 20);
 			this._lbl_multi_deposit_total.TabIndex = 447;
-			this._lbl_multi_deposit_total.Text = "multi_deposit_total";
+			this._lbl_multi_deposit_total.Text = "";
 			this._lbl_multi_deposit_total.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_deposit_total);
 			//
@@ -4941,7 +4941,7 @@ namespace EvviZo
 			this._lbl_multi_deposit_remain.Name = "lbl_multi_deposit_remain";
 			this._lbl_multi_deposit_remain.Size = new Size(120, 20);
 			this._lbl_multi_deposit_remain.TabIndex = 448;
-			this._lbl_multi_deposit_remain.Text = "multi_deposit_remain";
+			this._lbl_multi_deposit_remain.Text = "";
 			this._lbl_multi_deposit_remain.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_deposit_remain);
 			//
@@ -4999,7 +4999,7 @@ namespace EvviZo
 			this._cbx_multi_unpaid_notpay.Name = "cbx_multi_unpaid_notpay";
 			this._cbx_multi_unpaid_notpay.Size = new Size(150, 22);
 			this._cbx_multi_unpaid_notpay.TabIndex = 454;
-			this._cbx_multi_unpaid_notpay.Text = "multi_unpaid_notpay";
+			this._cbx_multi_unpaid_notpay.Text = "未収金を精算しない";
 			this._cbx_multi_unpaid_notpay.AutoSize = false;
 			this.Controls.Add(this._cbx_multi_unpaid_notpay);
 			//
@@ -5019,7 +5019,7 @@ namespace EvviZo
 			this._lbl_multi_unpaid_withdrawal.Name = "lbl_multi_unpaid_withdrawal";
 			this._lbl_multi_unpaid_withdrawal.Size = new Size(120, 20);
 			this._lbl_multi_unpaid_withdrawal.TabIndex = 456;
-			this._lbl_multi_unpaid_withdrawal.Text = "multi_unpaid_withdrawal";
+			this._lbl_multi_unpaid_withdrawal.Text = "";
 			this._lbl_multi_unpaid_withdrawal.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_unpaid_withdrawal);
 			//
@@ -5037,7 +5037,7 @@ namespace EvviZo
 			this._lbl_multi_payment.Name = "lbl_multi_payment";
 			this._lbl_multi_payment.Size = new Size(120, 20);
 			this._lbl_multi_payment.TabIndex = 458;
-			this._lbl_multi_payment.Text = "multi_payment";
+			this._lbl_multi_payment.Text = "";
 			this._lbl_multi_payment.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment);
 			//
@@ -5047,7 +5047,7 @@ namespace EvviZo
 			this._lbl_multi_open_paymentedit.Name = "lbl_multi_open_paymentedit";
 			this._lbl_multi_open_paymentedit.Size = new Size(120, 20);
 			this._lbl_multi_open_paymentedit.TabIndex = 459;
-			this._lbl_multi_open_paymentedit.Text = "multi_open_paymentedit";
+			this._lbl_multi_open_paymentedit.Text = "変更";
 			this._lbl_multi_open_paymentedit.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_open_paymentedit);
 			//
@@ -5057,7 +5057,7 @@ namespace EvviZo
 			this._lbl_multi_cap_payment.Name = "lbl_multi_cap_payment";
 			this._lbl_multi_cap_payment.Size = new Size(120, 20);
 			this._lbl_multi_cap_payment.TabIndex = 460;
-			this._lbl_multi_cap_payment.Text = "multi_cap_payment";
+			this._lbl_multi_cap_payment.Text = "支払額";
 			this._lbl_multi_cap_payment.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_cap_payment);
 			//
@@ -5067,7 +5067,7 @@ namespace EvviZo
 			this._lbl_multi_payment_title.Name = "lbl_multi_payment_title";
 			this._lbl_multi_payment_title.Size = new Size(120, 20);
 			this._lbl_multi_payment_title.TabIndex = 461;
-			this._lbl_multi_payment_title.Text = "multi_payment_title";
+			this._lbl_multi_payment_title.Text = "支払";
 			this._lbl_multi_payment_title.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_title);
 			//
@@ -5077,7 +5077,7 @@ namespace EvviZo
 			this._lbl_multi_payment_creditcardcorp.Name = "lbl_multi_payment_creditcardcorp";
 			this._lbl_multi_payment_creditcardcorp.Size = new Size(120, 20);
 			this._lbl_multi_payment_creditcardcorp.TabIndex = 462;
-			this._lbl_multi_payment_creditcardcorp.Text = "multi_payment_creditcardcorp";
+			this._lbl_multi_payment_creditcardcorp.Text = "";
 			this._lbl_multi_payment_creditcardcorp.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_creditcardcorp);
 			//
@@ -5087,7 +5087,7 @@ namespace EvviZo
 			this._btn_multi_next_prev.Name = "btn_multi_next_prev";
 			this._btn_multi_next_prev.Size = new Size(90, 28);
 			this._btn_multi_next_prev.TabIndex = 463;
-			this._btn_multi_next_prev.Text = "multi_next_prev";
+			this._btn_multi_next_prev.Text = "次へ";
 			this._btn_multi_next_prev.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_next_prev);
 			//
@@ -5113,7 +5113,7 @@ namespace EvviZo
 			this._rbtn_pet_multi.Name = "rbtn_pet_multi";
 			this._rbtn_pet_multi.Size = new Size(150, 22);
 			this._rbtn_pet_multi.TabIndex = 466;
-			this._rbtn_pet_multi.Text = "pet_multi";
+			this._rbtn_pet_multi.Text = "複数ペット";
 			this._rbtn_pet_multi.AutoSize = false;
 			this.Controls.Add(this._rbtn_pet_multi);
 			//
@@ -5123,7 +5123,7 @@ namespace EvviZo
 			this._lbl_multi_payment_edit.Name = "lbl_multi_payment_edit";
 			this._lbl_multi_payment_edit.Size = new Size(120, 20);
 			this._lbl_multi_payment_edit.TabIndex = 467;
-			this._lbl_multi_payment_edit.Text = "multi_payment_edit";
+			this._lbl_multi_payment_edit.Text = "";
 			this._lbl_multi_payment_edit.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_edit);
 			//
@@ -5133,7 +5133,7 @@ namespace EvviZo
 			this._lbl_multi_payment_edit_cap.Name = "lbl_multi_payment_edit_cap";
 			this._lbl_multi_payment_edit_cap.Size = new Size(120, 20);
 			this._lbl_multi_payment_edit_cap.TabIndex = 468;
-			this._lbl_multi_payment_edit_cap.Text = "multi_payment_edit_cap";
+			this._lbl_multi_payment_edit_cap.Text = "";
 			this._lbl_multi_payment_edit_cap.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_edit_cap);
 			//
@@ -5143,7 +5143,7 @@ namespace EvviZo
 			this._lbl_open_depositedit.Name = "lbl_open_depositedit";
 			this._lbl_open_depositedit.Size = new Size(120, 20);
 			this._lbl_open_depositedit.TabIndex = 469;
-			this._lbl_open_depositedit.Text = "open_depositedit";
+			this._lbl_open_depositedit.Text = "変更";
 			this._lbl_open_depositedit.AutoSize = false;
 			this.Controls.Add(this._lbl_open_depositedit);
 			//
@@ -5153,7 +5153,7 @@ namespace EvviZo
 			this._lbl_close_depositedit.Name = "lbl_close_depositedit";
 			this._lbl_close_depositedit.Size = new Size(120, 20);
 			this._lbl_close_depositedit.TabIndex = 470;
-			this._lbl_close_depositedit.Text = "close_depositedit";
+			this._lbl_close_depositedit.Text = "閉じる";
 			this._lbl_close_depositedit.AutoSize = false;
 			this.Controls.Add(this._lbl_close_depositedit);
 			//
@@ -5163,7 +5163,7 @@ namespace EvviZo
 			this._lbl_open_paymentedit.Name = "lbl_open_paymentedit";
 			this._lbl_open_paymentedit.Size = new Size(120, 20);
 			this._lbl_open_paymentedit.TabIndex = 471;
-			this._lbl_open_paymentedit.Text = "open_paymentedit";
+			this._lbl_open_paymentedit.Text = "変更";
 			this._lbl_open_paymentedit.AutoSize = false;
 			this.Controls.Add(this._lbl_open_paymentedit);
 			//
@@ -5173,7 +5173,7 @@ namespace EvviZo
 			this._lbl_close_paymentedit.Name = "lbl_close_paymentedit";
 			this._lbl_close_paymentedit.Size = new Size(120, 20);
 			this._lbl_close_paymentedit.TabIndex = 472;
-			this._lbl_close_paymentedit.Text = "close_paymentedit";
+			this._lbl_close_paymentedit.Text = "閉じる";
 			this._lbl_close_paymentedit.AutoSize = false;
 			this.Controls.Add(this._lbl_close_paymentedit);
 			//
@@ -5183,7 +5183,7 @@ namespace EvviZo
 			this._lbl_multi_payment_info.Name = "lbl_multi_payment_info";
 			this._lbl_multi_payment_info.Size = new Size(120, 20);
 			this._lbl_multi_payment_info.TabIndex = 473;
-			this._lbl_multi_payment_info.Text = "multi_payment_info";
+			this._lbl_multi_payment_info.Text = "";
 			this._lbl_multi_payment_info.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_payment_info);
 			//
@@ -5209,7 +5209,7 @@ namespace EvviZo
 			this._lbl_spread1_msg2.Name = "lbl_spread1_msg2";
 			this._lbl_spread1_msg2.Size = new Size(120, 20);
 			this._lbl_spread1_msg2.TabIndex = 476;
-			this._lbl_spread1_msg2.Text = "spread1_msg2";
+			this._lbl_spread1_msg2.Text = "";
 			this._lbl_spread1_msg2.AutoSize = false;
 			this.Controls.Add(this._lbl_spread1_msg2);
 			//
@@ -5219,7 +5219,7 @@ namespace EvviZo
 			this._lbl_spread1_msg1.Name = "lbl_spread1_msg1";
 			this._lbl_spread1_msg1.Size = new Size(120, 20);
 			this._lbl_spread1_msg1.TabIndex = 477;
-			this._lbl_spread1_msg1.Text = "spread1_msg1";
+			this._lbl_spread1_msg1.Text = "";
 			this._lbl_spread1_msg1.AutoSize = false;
 			this.Controls.Add(this._lbl_spread1_msg1);
 			//
@@ -5265,7 +5265,7 @@ namespace EvviZo
 			this._gbx_multi_spread1_anicom.Name = "gbx_multi_spread1_anicom";
 			this._gbx_multi_spread1_anicom.Size = new Size(200, 70);
 			this._gbx_multi_spread1_anicom.TabIndex = 482;
-			this._gbx_multi_spread1_anicom.Text = "multi_spread1_anicom";
+			this._gbx_multi_spread1_anicom.Text = "アニコム";
 			this.Controls.Add(this._gbx_multi_spread1_anicom);
 			//
 			// Label86
@@ -5300,7 +5300,7 @@ namespace EvviZo
 			this._btn_copy_spec_detail.Name = "btn_copy_spec_detail";
 			this._btn_copy_spec_detail.Size = new Size(90, 28);
 			this._btn_copy_spec_detail.TabIndex = 486;
-			this._btn_copy_spec_detail.Text = "copy_spec_detail";
+			this._btn_copy_spec_detail.Text = "明細コピー";
 			this._btn_copy_spec_detail.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_copy_spec_detail);
 			//
@@ -5326,7 +5326,7 @@ namespace EvviZo
 			this._lbl_multi_selfreg_print_info.Name = "lbl_multi_selfreg_print_info";
 			this._lbl_multi_selfreg_print_info.Size = new Size(120, 20);
 			this._lbl_multi_selfreg_print_info.TabIndex = 489;
-			this._lbl_multi_selfreg_print_info.Text = "multi_selfreg_print_info";
+			this._lbl_multi_selfreg_print_info.Text = "";
 			this._lbl_multi_selfreg_print_info.AutoSize = false;
 			this.Controls.Add(this._lbl_multi_selfreg_print_info);
 			//
@@ -5336,7 +5336,7 @@ namespace EvviZo
 			this._lbl_selfreg_print_info.Name = "lbl_selfreg_print_info";
 			this._lbl_selfreg_print_info.Size = new Size(120, 20);
 			this._lbl_selfreg_print_info.TabIndex = 490;
-			this._lbl_selfreg_print_info.Text = "selfreg_print_info";
+			this._lbl_selfreg_print_info.Text = "";
 			this._lbl_selfreg_print_info.AutoSize = false;
 			this.Controls.Add(this._lbl_selfreg_print_info);
 			//
@@ -5346,7 +5346,7 @@ namespace EvviZo
 			this._btn_print_specsheet_setting_only.Name = "btn_print_specsheet_setting_only";
 			this._btn_print_specsheet_setting_only.Size = new Size(90, 28);
 			this._btn_print_specsheet_setting_only.TabIndex = 491;
-			this._btn_print_specsheet_setting_only.Text = "print_specsheet_setting_only";
+			this._btn_print_specsheet_setting_only.Text = "印刷設定";
 			this._btn_print_specsheet_setting_only.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_print_specsheet_setting_only);
 			//
@@ -5356,7 +5356,7 @@ namespace EvviZo
 			this._btn_multi_print_specsheet_setting_only.Name = "btn_multi_print_specsheet_setting_only";
 			this._btn_multi_print_specsheet_setting_only.Size = new Size(90, 28);
 			this._btn_multi_print_specsheet_setting_only.TabIndex = 492;
-			this._btn_multi_print_specsheet_setting_only.Text = "multi_print_specsheet_setting_only";
+			this._btn_multi_print_specsheet_setting_only.Text = "印刷設定";
 			this._btn_multi_print_specsheet_setting_only.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_multi_print_specsheet_setting_only);
 			//
@@ -5366,7 +5366,7 @@ namespace EvviZo
 			this._btn_print_receipt_withdrawal_setting_only.Name = "btn_print_receipt_withdrawal_setting_only";
 			this._btn_print_receipt_withdrawal_setting_only.Size = new Size(90, 28);
 			this._btn_print_receipt_withdrawal_setting_only.TabIndex = 493;
-			this._btn_print_receipt_withdrawal_setting_only.Text = "print_receipt_withdrawal_setting_only";
+			this._btn_print_receipt_withdrawal_setting_only.Text = "印刷設定";
 			this._btn_print_receipt_withdrawal_setting_only.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_print_receipt_withdrawal_setting_only);
 			//
@@ -5384,7 +5384,7 @@ namespace EvviZo
 			this._lbl_disclaimer_specsheet.Name = "lbl_disclaimer_specsheet";
 			this._lbl_disclaimer_specsheet.Size = new Size(120, 20);
 			this._lbl_disclaimer_specsheet.TabIndex = 495;
-			this._lbl_disclaimer_specsheet.Text = "disclaimer_specsheet";
+			this._lbl_disclaimer_specsheet.Text = "";
 			this._lbl_disclaimer_specsheet.AutoSize = false;
 			this.Controls.Add(this._lbl_disclaimer_specsheet);
 			//
