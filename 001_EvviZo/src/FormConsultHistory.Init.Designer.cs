@@ -1371,7 +1371,7 @@ namespace EvviZo
 			kyDateCapLabel.Location = new Point(1064, 8);
 			kyDateCapLabel.Name = "kyDateCapLabel";
 			kyDateCapLabel.Size = new Size(100, 20);
-			kyDateCapLabel.Text = "ky date";
+			kyDateCapLabel.Text = "接種日";
 			// 
 			// kyokenEditButton
 			// 
@@ -1431,7 +1431,7 @@ namespace EvviZo
 			kyDropDownButton.Location = new Point(420, 54);
 			kyDropDownButton.Name = "kyDropDownButton";
 			kyDropDownButton.Size = new Size(90, 26);
-			kyDropDownButton.Text = "ky drop";
+			kyDropDownButton.Text = "新規";
 			kyDropDownButton.UseVisualStyleBackColor = true;
 			// 
 			// pageLabel
@@ -1511,7 +1511,7 @@ namespace EvviZo
 			dispHistoryRadio.Location = new Point(8, 686);
 			dispHistoryRadio.Name = "dispHistoryRadio";
 			dispHistoryRadio.Size = new Size(110, 20);
-			dispHistoryRadio.Text = "disp history";
+			dispHistoryRadio.Text = "過去も表示";
 			dispHistoryRadio.AutoSize = true;
 			// 
 			// dispOneRadio
@@ -1519,7 +1519,7 @@ namespace EvviZo
 			dispOneRadio.Location = new Point(124, 686);
 			dispOneRadio.Name = "dispOneRadio";
 			dispOneRadio.Size = new Size(110, 20);
-			dispOneRadio.Text = "disp one";
+			dispOneRadio.Text = "当日のみ";
 			dispOneRadio.AutoSize = true;
 			// 
 			// label4
@@ -1590,14 +1590,14 @@ namespace EvviZo
 			karteAttendingCapLabel.Location = new Point(8, 732);
 			karteAttendingCapLabel.Name = "karteAttendingCapLabel";
 			karteAttendingCapLabel.Size = new Size(100, 20);
-			karteAttendingCapLabel.Text = "karte attending";
+			karteAttendingCapLabel.Text = "担当医";
 			// 
 			// benExamButton
 			// 
 			benExamButton.Location = new Point(114, 732);
 			benExamButton.Name = "benExamButton";
 			benExamButton.Size = new Size(90, 26);
-			benExamButton.Text = "ben exam";
+			benExamButton.Text = "印刷";
 			benExamButton.UseVisualStyleBackColor = true;
 			// 
 			// fkHistoryPanel
@@ -1841,7 +1841,7 @@ namespace EvviZo
 			ekarteAddConsultGroupBox.Location = new Point(114, 104);
 			ekarteAddConsultGroupBox.Name = "ekarteAddConsultGroupBox";
 			ekarteAddConsultGroupBox.Size = new Size(208, 42);
-			ekarteAddConsultGroupBox.Text = "add consult";
+			ekarteAddConsultGroupBox.Text = "診察の追加";
 			ekarteAddConsultGroupBox.TabStop = false;
 			// 
 			// ekarteAddConsultButton
@@ -1885,7 +1885,7 @@ namespace EvviZo
 			ekarteSpecAllRadio.Location = new Point(414, 152);
 			ekarteSpecAllRadio.Name = "ekarteSpecAllRadio";
 			ekarteSpecAllRadio.Size = new Size(110, 20);
-			ekarteSpecAllRadio.Text = "spec all";
+			ekarteSpecAllRadio.Text = "すべて";
 			ekarteSpecAllRadio.AutoSize = true;
 			// 
 			// ekarteSpecSelectDateRadio
@@ -1893,7 +1893,7 @@ namespace EvviZo
 			ekarteSpecSelectDateRadio.Location = new Point(8, 318);
 			ekarteSpecSelectDateRadio.Name = "ekarteSpecSelectDateRadio";
 			ekarteSpecSelectDateRadio.Size = new Size(110, 20);
-			ekarteSpecSelectDateRadio.Text = "spec select date";
+			ekarteSpecSelectDateRadio.Text = "指定日";
 			ekarteSpecSelectDateRadio.AutoSize = true;
 			// 
 			// ekartePageLabel
@@ -1919,7 +1919,7 @@ namespace EvviZo
 			ekarteViewerButton.Location = new Point(442, 318);
 			ekarteViewerButton.Name = "ekarteViewerButton";
 			ekarteViewerButton.Size = new Size(90, 26);
-			ekarteViewerButton.Text = "viewer";
+			ekarteViewerButton.Text = "ビューア";
 			ekarteViewerButton.UseVisualStyleBackColor = true;
 			// 
 			// ekarteConsultDateGrid
@@ -2064,7 +2064,7 @@ namespace EvviZo
 			ekarteImgDataMovieRadio.Location = new Point(8, 100);
 			ekarteImgDataMovieRadio.Name = "ekarteImgDataMovieRadio";
 			ekarteImgDataMovieRadio.Size = new Size(110, 20);
-			ekarteImgDataMovieRadio.Text = "img data movie";
+			ekarteImgDataMovieRadio.Text = "動画";
 			ekarteImgDataMovieRadio.AutoSize = true;
 			// 
 			// ekarteImgDataImgRadio
@@ -2072,7 +2072,7 @@ namespace EvviZo
 			ekarteImgDataImgRadio.Location = new Point(124, 100);
 			ekarteImgDataImgRadio.Name = "ekarteImgDataImgRadio";
 			ekarteImgDataImgRadio.Size = new Size(110, 20);
-			ekarteImgDataImgRadio.Text = "img data img";
+			ekarteImgDataImgRadio.Text = "画像";
 			ekarteImgDataImgRadio.AutoSize = true;
 			// 
 			// ekarteImgDataPdfRadio
@@ -2080,7 +2080,7 @@ namespace EvviZo
 			ekarteImgDataPdfRadio.Location = new Point(240, 100);
 			ekarteImgDataPdfRadio.Name = "ekarteImgDataPdfRadio";
 			ekarteImgDataPdfRadio.Size = new Size(110, 20);
-			ekarteImgDataPdfRadio.Text = "img data pdf";
+			ekarteImgDataPdfRadio.Text = "PDF";
 			ekarteImgDataPdfRadio.AutoSize = true;
 			// 
 			// ekarteImgDataSchemaRadio
@@ -2088,7 +2088,7 @@ namespace EvviZo
 			ekarteImgDataSchemaRadio.Location = new Point(356, 100);
 			ekarteImgDataSchemaRadio.Name = "ekarteImgDataSchemaRadio";
 			ekarteImgDataSchemaRadio.Size = new Size(110, 20);
-			ekarteImgDataSchemaRadio.Text = "img data schema";
+			ekarteImgDataSchemaRadio.Text = "シェーマ";
 			ekarteImgDataSchemaRadio.AutoSize = true;
 			// 
 			// ekarteImgDataAllRadio
@@ -2096,7 +2096,7 @@ namespace EvviZo
 			ekarteImgDataAllRadio.Location = new Point(8, 126);
 			ekarteImgDataAllRadio.Name = "ekarteImgDataAllRadio";
 			ekarteImgDataAllRadio.Size = new Size(110, 20);
-			ekarteImgDataAllRadio.Text = "img data all";
+			ekarteImgDataAllRadio.Text = "すべて";
 			ekarteImgDataAllRadio.AutoSize = true;
 			// 
 			// ekarteImgDataNextPageButton
@@ -2932,7 +2932,7 @@ namespace EvviZo
 			ltx.Location = new Point(630, 2954);
 			ltx.Name = "HistoryDropDownButton1";
 			ltx.Size = new Size(90, 26);
-			ltx.Text = "drop down button 1";
+			ltx.Text = "";
 			ltx.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton6
@@ -3056,7 +3056,7 @@ namespace EvviZo
 			luh.Location = new Point(964, 3000);
 			luh.Name = "HistoryDropDownButton2";
 			luh.Size = new Size(90, 26);
-			luh.Text = "drop down button 2";
+			luh.Text = "";
 			luh.UseVisualStyleBackColor = true;
 			// 
 			// HistoryGrid2
@@ -3628,7 +3628,7 @@ namespace EvviZo
 			_GroupBoxStar.Location = new Point(8, 8);
 			_GroupBoxStar.Name = "GroupBoxStar";
 			_GroupBoxStar.Size = new Size(60, 40);
-			_GroupBoxStar.Text = "star";
+			_GroupBoxStar.Text = "";
 			_GroupBoxStar.TabStop = false;
 			// 
 			// LabelConsutHistoryS11
@@ -3642,7 +3642,7 @@ namespace EvviZo
 			_RB_SetFlag1.Location = new Point(202, 3624);
 			_RB_SetFlag1.Name = "RB_SetFlag1";
 			_RB_SetFlag1.Size = new Size(110, 20);
-			_RB_SetFlag1.Text = "set flag 1";
+			_RB_SetFlag1.Text = "";
 			_RB_SetFlag1.AutoSize = true;
 			// 
 			// RB_SetFlagS11
@@ -3650,7 +3650,7 @@ namespace EvviZo
 			_RB_SetFlagS11.Location = new Point(318, 3624);
 			_RB_SetFlagS11.Name = "RB_SetFlagS11";
 			_RB_SetFlagS11.Size = new Size(110, 20);
-			_RB_SetFlagS11.Text = "set flag s 11";
+			_RB_SetFlagS11.Text = "";
 			_RB_SetFlagS11.AutoSize = true;
 			// 
 			// RB_SetFlag3
@@ -3658,7 +3658,7 @@ namespace EvviZo
 			_RB_SetFlag3.Location = new Point(434, 3624);
 			_RB_SetFlag3.Name = "RB_SetFlag3";
 			_RB_SetFlag3.Size = new Size(110, 20);
-			_RB_SetFlag3.Text = "set flag 3";
+			_RB_SetFlag3.Text = "";
 			_RB_SetFlag3.AutoSize = true;
 			// 
 			// PanelRadioButton_BtsFlg
@@ -3994,14 +3994,14 @@ namespace EvviZo
 			m_tabByoto.Location = new Point(1, 24);
 			m_tabByoto.Name = "tabByoto";
 			m_tabByoto.Size = new Size(690, 176);
-			m_tabByoto.Text = "byoto";
+			m_tabByoto.Text = "入院";
 			// 
 			// btnByoto
 			// 
 			_btnByoto.Location = new Point(8, 8);
 			_btnByoto.Name = "btnByoto";
 			_btnByoto.Size = new Size(90, 26);
-			_btnByoto.Text = "byoto";
+			_btnByoto.Text = "入院";
 			_btnByoto.UseVisualStyleBackColor = true;
 			// 
 			// LabelByoto
@@ -4029,7 +4029,7 @@ namespace EvviZo
 			m_tabSoap.Location = new Point(1, 24);
 			m_tabSoap.Name = "tabSoap";
 			m_tabSoap.Size = new Size(488, 176);
-			m_tabSoap.Text = "soap";
+			m_tabSoap.Text = "SOAP";
 			// 
 			// PanelGrdSoap
 			// 
@@ -4069,7 +4069,7 @@ namespace EvviZo
 			m_tabReadListDay.Location = new Point(1, 24);
 			m_tabReadListDay.Name = "tabReadListDay";
 			m_tabReadListDay.Size = new Size(82, 56);
-			m_tabReadListDay.Text = "read list day";
+			m_tabReadListDay.Text = "";
 			// 
 			// PanelGrdReadListDay
 			// 
@@ -4244,7 +4244,7 @@ namespace EvviZo
 			ButtonAairy.Location = new Point(966, 4292);
 			ButtonAairy.Name = "ButtonAairy";
 			ButtonAairy.Size = new Size(90, 26);
-			ButtonAairy.Text = "aairy";
+			ButtonAairy.Text = "";
 			ButtonAairy.UseVisualStyleBackColor = true;
 			// 
 			// ButtonKirokuKakunin
@@ -4252,7 +4252,7 @@ namespace EvviZo
 			ButtonKirokuKakunin.Location = new Point(1062, 4292);
 			ButtonKirokuKakunin.Name = "ButtonKirokuKakunin";
 			ButtonKirokuKakunin.Size = new Size(90, 26);
-			ButtonKirokuKakunin.Text = "kiroku kakunin";
+			ButtonKirokuKakunin.Text = "記録確認";
 			ButtonKirokuKakunin.UseVisualStyleBackColor = true;
 			// 
 			// ButtonKilo
@@ -4260,7 +4260,7 @@ namespace EvviZo
 			ButtonKilo.Location = new Point(1158, 4292);
 			ButtonKilo.Name = "ButtonKilo";
 			ButtonKilo.Size = new Size(90, 26);
-			ButtonKilo.Text = "kilo";
+			ButtonKilo.Text = "体重";
 			ButtonKilo.UseVisualStyleBackColor = true;
 			// 
 			// LabelKagenitaisaku
@@ -4316,7 +4316,7 @@ namespace EvviZo
 			ButtonKagenitaisaku.Location = new Point(856, 4474);
 			ButtonKagenitaisaku.Name = "ButtonKagenitaisaku";
 			ButtonKagenitaisaku.Size = new Size(90, 26);
-			ButtonKagenitaisaku.Text = "kagenitaisaku";
+			ButtonKagenitaisaku.Text = "";
 			ButtonKagenitaisaku.UseVisualStyleBackColor = true;
 			// 
 			// ButtonWeightHistory
@@ -4324,7 +4324,7 @@ namespace EvviZo
 			ButtonWeightHistory.Location = new Point(952, 4474);
 			ButtonWeightHistory.Name = "ButtonWeightHistory";
 			ButtonWeightHistory.Size = new Size(90, 26);
-			ButtonWeightHistory.Text = "weight history";
+			ButtonWeightHistory.Text = "体重履歴";
 			ButtonWeightHistory.UseVisualStyleBackColor = true;
 			// 
 			// ButtonEnlargement
@@ -4332,7 +4332,7 @@ namespace EvviZo
 			ButtonEnlargement.Location = new Point(1048, 4474);
 			ButtonEnlargement.Name = "ButtonEnlargement";
 			ButtonEnlargement.Size = new Size(90, 26);
-			ButtonEnlargement.Text = "enlargement";
+			ButtonEnlargement.Text = "拡大";
 			ButtonEnlargement.UseVisualStyleBackColor = true;
 			// 
 			// ButtonLine1
@@ -4432,7 +4432,7 @@ namespace EvviZo
 			withEventsField_StateNone.Location = new Point(286, 4546);
 			withEventsField_StateNone.Name = "StateNone";
 			withEventsField_StateNone.Size = new Size(110, 20);
-			withEventsField_StateNone.Text = "state none";
+			withEventsField_StateNone.Text = "";
 			withEventsField_StateNone.AutoSize = true;
 			// 
 			// StateBothTra
@@ -4440,7 +4440,7 @@ namespace EvviZo
 			withEventsField_StateBothTra.Location = new Point(402, 4546);
 			withEventsField_StateBothTra.Name = "StateBothTra";
 			withEventsField_StateBothTra.Size = new Size(110, 20);
-			withEventsField_StateBothTra.Text = "state both tra";
+			withEventsField_StateBothTra.Text = "";
 			withEventsField_StateBothTra.AutoSize = true;
 			// 
 			// Label17
@@ -4462,7 +4462,7 @@ namespace EvviZo
 			withEventsField_BSearchcb.Location = new Point(720, 4546);
 			withEventsField_BSearchcb.Name = "BSearchcb";
 			withEventsField_BSearchcb.Size = new Size(90, 26);
-			withEventsField_BSearchcb.Text = "b searchcb";
+			withEventsField_BSearchcb.Text = "検索";
 			withEventsField_BSearchcb.UseVisualStyleBackColor = true;
 			// 
 			// Panel7
@@ -4557,7 +4557,7 @@ namespace EvviZo
 			withEventsField_BRecheck.Location = new Point(948, 4592);
 			withEventsField_BRecheck.Name = "BRecheck";
 			withEventsField_BRecheck.Size = new Size(90, 26);
-			withEventsField_BRecheck.Text = "b recheck";
+			withEventsField_BRecheck.Text = "再表示";
 			withEventsField_BRecheck.Click += BRecheck_Click;
 			withEventsField_BRecheck.UseVisualStyleBackColor = true;
 			// 
@@ -4582,7 +4582,7 @@ namespace EvviZo
 			withEventsField_BCopy.Location = new Point(8, 4638);
 			withEventsField_BCopy.Name = "BCopy";
 			withEventsField_BCopy.Size = new Size(90, 26);
-			withEventsField_BCopy.Text = "b copy";
+			withEventsField_BCopy.Text = "コピー";
 			withEventsField_BCopy.UseVisualStyleBackColor = true;
 			// 
 			// HistoryGrid
@@ -4603,7 +4603,7 @@ namespace EvviZo
 			withEventsField_Check_UserDateFix_Open.Location = new Point(576, 4638);
 			withEventsField_Check_UserDateFix_Open.Name = "Check_UserDateFix_Open";
 			withEventsField_Check_UserDateFix_Open.Size = new Size(110, 20);
-			withEventsField_Check_UserDateFix_Open.Text = "user date fix open";
+			withEventsField_Check_UserDateFix_Open.Text = "";
 			withEventsField_Check_UserDateFix_Open.AutoSize = true;
 			// 
 			// Check_UserDateFix_Crea
@@ -4611,7 +4611,7 @@ namespace EvviZo
 			withEventsField_Check_UserDateFix_Crea.Location = new Point(692, 4638);
 			withEventsField_Check_UserDateFix_Crea.Name = "Check_UserDateFix_Crea";
 			withEventsField_Check_UserDateFix_Crea.Size = new Size(110, 20);
-			withEventsField_Check_UserDateFix_Crea.Text = "user date fix crea";
+			withEventsField_Check_UserDateFix_Crea.Text = "";
 			withEventsField_Check_UserDateFix_Crea.AutoSize = true;
 			// 
 			// Check_UserDateFix_Close
@@ -4619,7 +4619,7 @@ namespace EvviZo
 			withEventsField_Check_UserDateFix_Close.Location = new Point(808, 4638);
 			withEventsField_Check_UserDateFix_Close.Name = "Check_UserDateFix_Close";
 			withEventsField_Check_UserDateFix_Close.Size = new Size(110, 20);
-			withEventsField_Check_UserDateFix_Close.Text = "user date fix close";
+			withEventsField_Check_UserDateFix_Close.Text = "";
 			withEventsField_Check_UserDateFix_Close.AutoSize = true;
 			// 
 			// Check_UserDateFix_Final
@@ -4627,7 +4627,7 @@ namespace EvviZo
 			withEventsField_Check_UserDateFix_Final.Location = new Point(924, 4638);
 			withEventsField_Check_UserDateFix_Final.Name = "Check_UserDateFix_Final";
 			withEventsField_Check_UserDateFix_Final.Size = new Size(110, 20);
-			withEventsField_Check_UserDateFix_Final.Text = "user date fix final";
+			withEventsField_Check_UserDateFix_Final.Text = "";
 			withEventsField_Check_UserDateFix_Final.AutoSize = true;
 			// 
 			// AllViewCheck
@@ -4635,7 +4635,7 @@ namespace EvviZo
 			withEventsField_AllViewCheck.Location = new Point(1040, 4638);
 			withEventsField_AllViewCheck.Name = "AllViewCheck";
 			withEventsField_AllViewCheck.Size = new Size(110, 20);
-			withEventsField_AllViewCheck.Text = "all view";
+			withEventsField_AllViewCheck.Text = "すべて表示";
 			withEventsField_AllViewCheck.AutoSize = true;
 			// 
 			// BFilter
@@ -4703,7 +4703,7 @@ namespace EvviZo
 			withEventsField_StateBothOut.Location = new Point(806, 4804);
 			withEventsField_StateBothOut.Name = "StateBothOut";
 			withEventsField_StateBothOut.Size = new Size(110, 20);
-			withEventsField_StateBothOut.Text = "state both out";
+			withEventsField_StateBothOut.Text = "";
 			withEventsField_StateBothOut.AutoSize = true;
 			// 
 			// Label62
@@ -4717,7 +4717,7 @@ namespace EvviZo
 			withEventsField_CableFilOut.Location = new Point(1028, 4804);
 			withEventsField_CableFilOut.Name = "CableFilOut";
 			withEventsField_CableFilOut.Size = new Size(110, 20);
-			withEventsField_CableFilOut.Text = "cable fil out";
+			withEventsField_CableFilOut.Text = "";
 			withEventsField_CableFilOut.AutoSize = true;
 			// 
 			// BCableFilter
@@ -4824,7 +4824,7 @@ namespace EvviZo
 			withEventsField_BLastDayCheck.Location = new Point(326, 5256);
 			withEventsField_BLastDayCheck.Name = "BLastDayCheck";
 			withEventsField_BLastDayCheck.Size = new Size(90, 26);
-			withEventsField_BLastDayCheck.Text = "b last day";
+			withEventsField_BLastDayCheck.Text = "最終来院日";
 			withEventsField_BLastDayCheck.UseVisualStyleBackColor = true;
 			// 
 			// Label5
@@ -4875,7 +4875,7 @@ namespace EvviZo
 			withEventsField_BSetSickName.Location = new Point(1124, 5256);
 			withEventsField_BSetSickName.Name = "BSetSickName";
 			withEventsField_BSetSickName.Size = new Size(90, 26);
-			withEventsField_BSetSickName.Text = "b set sick name";
+			withEventsField_BSetSickName.Text = "病名設定";
 			withEventsField_BSetSickName.UseVisualStyleBackColor = true;
 			// 
 			// SickName
@@ -4901,7 +4901,7 @@ namespace EvviZo
 			withEventsField_buttonProjectDate.Location = new Point(326, 5302);
 			withEventsField_buttonProjectDate.Name = "buttonProjectDate";
 			withEventsField_buttonProjectDate.Size = new Size(90, 26);
-			withEventsField_buttonProjectDate.Text = "project date";
+			withEventsField_buttonProjectDate.Text = "予定日";
 			withEventsField_buttonProjectDate.UseVisualStyleBackColor = true;
 			// 
 			// Panel16
@@ -4983,7 +4983,7 @@ namespace EvviZo
 			kyInjectNoCapLabel.Location = new Point(730, 5628);
 			kyInjectNoCapLabel.Name = "kyInjectNoCapLabel";
 			kyInjectNoCapLabel.Size = new Size(100, 20);
-			kyInjectNoCapLabel.Text = "ky inject no";
+			kyInjectNoCapLabel.Text = "注射済番号";
 			// 
 			// vaNewDropDownButton
 			// 
@@ -4999,7 +4999,7 @@ namespace EvviZo
 			nomiDropDownButton.Location = new Point(932, 5628);
 			nomiDropDownButton.Name = "nomiDropDownButton";
 			nomiDropDownButton.Size = new Size(90, 26);
-			nomiDropDownButton.Text = "nomi drop";
+			nomiDropDownButton.Text = "新規";
 			nomiDropDownButton.UseVisualStyleBackColor = true;
 			nomiDropDownButton.MouseClick += nomiDropDownButton_MouseClick;
 			// 
@@ -5008,7 +5008,7 @@ namespace EvviZo
 			fiDropDownButton.Location = new Point(1028, 5628);
 			fiDropDownButton.Name = "fiDropDownButton";
 			fiDropDownButton.Size = new Size(90, 26);
-			fiDropDownButton.Text = "fi drop";
+			fiDropDownButton.Text = "新規";
 			fiDropDownButton.UseVisualStyleBackColor = true;
 			fiDropDownButton.MouseClick += fiDropDownButton_MouseClick;
 			// 
@@ -5132,7 +5132,7 @@ namespace EvviZo
 			imageDataGroupBox.Location = new Point(332, 8);
 			imageDataGroupBox.Name = "imageDataGroupBox";
 			imageDataGroupBox.Size = new Size(60, 40);
-			imageDataGroupBox.Text = "image data";
+			imageDataGroupBox.Text = "画像データ";
 			imageDataGroupBox.TabStop = false;
 			// 
 			// imageDataPdfRadio
@@ -5140,7 +5140,7 @@ namespace EvviZo
 			imageDataPdfRadio.Location = new Point(398, 8);
 			imageDataPdfRadio.Name = "imageDataPdfRadio";
 			imageDataPdfRadio.Size = new Size(110, 20);
-			imageDataPdfRadio.Text = "image data pdf";
+			imageDataPdfRadio.Text = "PDF";
 			imageDataPdfRadio.AutoSize = true;
 			// 
 			// imageDataAllRadio
@@ -5148,7 +5148,7 @@ namespace EvviZo
 			imageDataAllRadio.Location = new Point(8, 54);
 			imageDataAllRadio.Name = "imageDataAllRadio";
 			imageDataAllRadio.Size = new Size(110, 20);
-			imageDataAllRadio.Text = "image data all";
+			imageDataAllRadio.Text = "すべて";
 			imageDataAllRadio.AutoSize = true;
 			// 
 			// imageDataMovieRadio
@@ -5156,7 +5156,7 @@ namespace EvviZo
 			imageDataMovieRadio.Location = new Point(124, 54);
 			imageDataMovieRadio.Name = "imageDataMovieRadio";
 			imageDataMovieRadio.Size = new Size(110, 20);
-			imageDataMovieRadio.Text = "image data movie";
+			imageDataMovieRadio.Text = "動画";
 			imageDataMovieRadio.AutoSize = true;
 			// 
 			// imageDataImgRadio
@@ -5164,7 +5164,7 @@ namespace EvviZo
 			imageDataImgRadio.Location = new Point(240, 54);
 			imageDataImgRadio.Name = "imageDataImgRadio";
 			imageDataImgRadio.Size = new Size(110, 20);
-			imageDataImgRadio.Text = "image data img";
+			imageDataImgRadio.Text = "画像";
 			imageDataImgRadio.AutoSize = true;
 			// 
 			// imageDataPanelC
@@ -5219,7 +5219,7 @@ namespace EvviZo
 			typical1Radio.Location = new Point(8, 8);
 			typical1Radio.Name = "typical1Radio";
 			typical1Radio.Size = new Size(110, 20);
-			typical1Radio.Text = "typical 1";
+			typical1Radio.Text = "定型1";
 			typical1Radio.AutoSize = true;
 			// 
 			// typical3Radio
@@ -5227,7 +5227,7 @@ namespace EvviZo
 			typical3Radio.Location = new Point(124, 8);
 			typical3Radio.Name = "typical3Radio";
 			typical3Radio.Size = new Size(110, 20);
-			typical3Radio.Text = "typical 3";
+			typical3Radio.Text = "定型3";
 			typical3Radio.AutoSize = true;
 			// 
 			// typical2Radio
@@ -5235,7 +5235,7 @@ namespace EvviZo
 			typical2Radio.Location = new Point(240, 8);
 			typical2Radio.Name = "typical2Radio";
 			typical2Radio.Size = new Size(110, 20);
-			typical2Radio.Text = "typical 2";
+			typical2Radio.Text = "定型2";
 			typical2Radio.AutoSize = true;
 			// 
 			// label61
