@@ -401,7 +401,7 @@ namespace EvviZo
             this.gbx_aggr_range.Location = new System.Drawing.Point(12, 586);
             this.gbx_aggr_range.Name = "gbx_aggr_range";
             this.gbx_aggr_range.Size = new System.Drawing.Size(600, 60);
-            this.gbx_aggr_range.Text = "aggr range";
+            this.gbx_aggr_range.Text = "集計範囲";
             //
             // btn_dummy
             //
@@ -427,7 +427,7 @@ namespace EvviZo
             this.GroupBox1.Location = new System.Drawing.Point(12, 654);
             this.GroupBox1.Name = "GroupBox1";
             this.GroupBox1.Size = new System.Drawing.Size(400, 60);
-            this.GroupBox1.Text = "GroupBox1";
+            this.GroupBox1.Text = "集計方法";
             //
             // GroupBox2
             //
@@ -438,14 +438,14 @@ namespace EvviZo
             this.GroupBox2.Location = new System.Drawing.Point(420, 654);
             this.GroupBox2.Name = "GroupBox2";
             this.GroupBox2.Size = new System.Drawing.Size(600, 70);
-            this.GroupBox2.Text = "GroupBox2";
+            this.GroupBox2.Text = "ファイル出力";
             //
             // Label43
             //
             this.Label43.Location = new System.Drawing.Point(12, 12);
             this.Label43.Name = "Label43";
             this.Label43.Size = new System.Drawing.Size(100, 20);
-            this.Label43.Text = "Label43";
+            this.Label43.Text = "月別 項目別売上";
             //
             // btn_back
             //
@@ -527,14 +527,14 @@ namespace EvviZo
             this.Label6.Location = new System.Drawing.Point(12, 43);
             this.Label6.Name = "Label6";
             this.Label6.Size = new System.Drawing.Size(100, 20);
-            this.Label6.Text = "Label6";
+            this.Label6.Text = "か月";
             //
             // Label9
             //
             this.Label9.Location = new System.Drawing.Point(12, 12);
             this.Label9.Name = "Label9";
             this.Label9.Size = new System.Drawing.Size(100, 20);
-            this.Label9.Text = "Label9";
+            this.Label9.Text = "～";
             //
             // lbl_endmonth
             //
@@ -548,14 +548,14 @@ namespace EvviZo
             this.Label2.Location = new System.Drawing.Point(12, 40);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(100, 20);
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             //
             // Label1
             //
             this.Label1.Location = new System.Drawing.Point(12, 12);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(100, 20);
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "開始月";
             //
             // tbx_beginmonth
             //
@@ -613,28 +613,28 @@ namespace EvviZo
             this.Label3.Location = new System.Drawing.Point(288, 12);
             this.Label3.Name = "Label3";
             this.Label3.Size = new System.Drawing.Size(100, 20);
-            this.Label3.Text = "Label3";
+            this.Label3.Text = "";
             //
             // Label4
             //
             this.Label4.Location = new System.Drawing.Point(396, 12);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(100, 20);
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             //
             // cbx_DEBUG_multi_clinic
             //
             this.cbx_DEBUG_multi_clinic.Location = new System.Drawing.Point(12, 12);
             this.cbx_DEBUG_multi_clinic.Name = "cbx_DEBUG_multi_clinic";
             this.cbx_DEBUG_multi_clinic.Size = new System.Drawing.Size(140, 22);
-            this.cbx_DEBUG_multi_clinic.Text = "DEBUG multi clinic";
+            this.cbx_DEBUG_multi_clinic.Text = "";
             //
             // Label30
             //
             this.Label30.Location = new System.Drawing.Point(160, 12);
             this.Label30.Name = "Label30";
             this.Label30.Size = new System.Drawing.Size(100, 20);
-            this.Label30.Text = "Label30";
+            this.Label30.Text = "";
             //
             // lbl_multi_clinic_no_anicom
             //
@@ -662,7 +662,7 @@ namespace EvviZo
             this.Label5.Location = new System.Drawing.Point(12, 42);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(100, 20);
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             //
             // btn_output_csv
             //
@@ -690,7 +690,7 @@ namespace EvviZo
             this.Label7.Location = new System.Drawing.Point(12, 50);
             this.Label7.Name = "Label7";
             this.Label7.Size = new System.Drawing.Size(100, 20);
-            this.Label7.Text = "Label7";
+            this.Label7.Text = "";
             //
             // FormBizByMonth
             //

@@ -311,7 +311,7 @@ namespace EvviZo
             this.GroupBox2.Location = new System.Drawing.Point(12, 12);
             this.GroupBox2.Name = "GroupBox2";
             this.GroupBox2.Size = new System.Drawing.Size(1240, 380);
-            this.GroupBox2.Text = "GroupBox2";
+            this.GroupBox2.Text = "抽出結果";
             //
             // Panel1
             //
@@ -343,14 +343,14 @@ namespace EvviZo
             this.GroupBox1.Location = new System.Drawing.Point(12, 576);
             this.GroupBox1.Name = "GroupBox1";
             this.GroupBox1.Size = new System.Drawing.Size(1240, 170);
-            this.GroupBox1.Text = "GroupBox1";
+            this.GroupBox1.Text = "抽出条件";
             //
             // Label5
             //
             this.Label5.Location = new System.Drawing.Point(12, 754);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(100, 20);
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             //
             // lbl_info
             //
@@ -377,21 +377,21 @@ namespace EvviZo
             this.cbx_DEBUG_multi_clinic.Location = new System.Drawing.Point(644, 754);
             this.cbx_DEBUG_multi_clinic.Name = "cbx_DEBUG_multi_clinic";
             this.cbx_DEBUG_multi_clinic.Size = new System.Drawing.Size(140, 22);
-            this.cbx_DEBUG_multi_clinic.Text = "DEBUG multi clinic";
+            this.cbx_DEBUG_multi_clinic.Text = "";
             //
             // Label30
             //
             this.Label30.Location = new System.Drawing.Point(792, 754);
             this.Label30.Name = "Label30";
             this.Label30.Size = new System.Drawing.Size(100, 20);
-            this.Label30.Text = "Label30";
+            this.Label30.Text = "";
             //
             // lbl_multi_clinic_no_anicom
             //
             this.lbl_multi_clinic_no_anicom.Location = new System.Drawing.Point(900, 754);
             this.lbl_multi_clinic_no_anicom.Name = "lbl_multi_clinic_no_anicom";
             this.lbl_multi_clinic_no_anicom.Size = new System.Drawing.Size(100, 20);
-            this.lbl_multi_clinic_no_anicom.Text = "multi clinic no anicom";
+            this.lbl_multi_clinic_no_anicom.Text = "";
             //
             // c1fg_result
             //
@@ -404,7 +404,7 @@ namespace EvviZo
             this.lbl_result_cap.Location = new System.Drawing.Point(12, 350);
             this.lbl_result_cap.Name = "lbl_result_cap";
             this.lbl_result_cap.Size = new System.Drawing.Size(100, 20);
-            this.lbl_result_cap.Text = "result cap";
+            this.lbl_result_cap.Text = "件数";
             //
             // lbl_count
             //
@@ -418,7 +418,7 @@ namespace EvviZo
             this.Label43.Location = new System.Drawing.Point(12, 12);
             this.Label43.Name = "Label43";
             this.Label43.Size = new System.Drawing.Size(100, 20);
-            this.Label43.Text = "Label43";
+            this.Label43.Text = "料金項目別 飼主・ペット一覧";
             //
             // btn_back
             //
@@ -465,7 +465,7 @@ namespace EvviZo
             this.gbx_dm.Location = new System.Drawing.Point(12, 50);
             this.gbx_dm.Name = "gbx_dm";
             this.gbx_dm.Size = new System.Drawing.Size(700, 90);
-            this.gbx_dm.Text = "dm";
+            this.gbx_dm.Text = "DM";
             //
             // cbbx_dm_ischeck
             //
@@ -478,7 +478,7 @@ namespace EvviZo
             this.Label11.Location = new System.Drawing.Point(180, 12);
             this.Label11.Name = "Label11";
             this.Label11.Size = new System.Drawing.Size(100, 20);
-            this.Label11.Text = "Label11";
+            this.Label11.Text = "";
             //
             // cbbx_dm
             //
@@ -498,7 +498,7 @@ namespace EvviZo
             this.Label21.Location = new System.Drawing.Point(12, 43);
             this.Label21.Name = "Label21";
             this.Label21.Size = new System.Drawing.Size(100, 20);
-            this.Label21.Text = "Label21";
+            this.Label21.Text = "";
             //
             // btn_pickup
             //
@@ -549,7 +549,7 @@ namespace EvviZo
             this.gbx_cond.Location = new System.Drawing.Point(320, 90);
             this.gbx_cond.Name = "gbx_cond";
             this.gbx_cond.Size = new System.Drawing.Size(300, 60);
-            this.gbx_cond.Text = "cond";
+            this.gbx_cond.Text = "抽出単位";
             //
             // lbl_date_warn
             //

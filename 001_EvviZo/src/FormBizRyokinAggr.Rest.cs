@@ -325,7 +325,7 @@ namespace EvviZo
             this.gbx_ryokin_no.Location = new System.Drawing.Point(12, 50);
             this.gbx_ryokin_no.Name = "gbx_ryokin_no";
             this.gbx_ryokin_no.Size = new System.Drawing.Size(1200, 300);
-            this.gbx_ryokin_no.Text = "ryokin no";
+            this.gbx_ryokin_no.Text = "料金項目";
             //
             // gbx_cond
             //
@@ -334,7 +334,7 @@ namespace EvviZo
             this.gbx_cond.Location = new System.Drawing.Point(12, 358);
             this.gbx_cond.Name = "gbx_cond";
             this.gbx_cond.Size = new System.Drawing.Size(300, 60);
-            this.gbx_cond.Text = "cond";
+            this.gbx_cond.Text = "集計単位";
             //
             // GroupBox1
             //
@@ -342,7 +342,7 @@ namespace EvviZo
             this.GroupBox1.Location = new System.Drawing.Point(320, 358);
             this.GroupBox1.Name = "GroupBox1";
             this.GroupBox1.Size = new System.Drawing.Size(800, 100);
-            this.GroupBox1.Text = "GroupBox1";
+            this.GroupBox1.Text = "集計期間";
             //
             // c1fg_ryokin
             //
@@ -460,7 +460,7 @@ namespace EvviZo
             this.GroupBox2.Location = new System.Drawing.Point(120, 12);
             this.GroupBox2.Name = "GroupBox2";
             this.GroupBox2.Size = new System.Drawing.Size(300, 60);
-            this.GroupBox2.Text = "GroupBox2";
+            this.GroupBox2.Text = "並び順";
             //
             // lbl_result_cap
             //
@@ -554,14 +554,14 @@ namespace EvviZo
             this.Label4.Location = new System.Drawing.Point(644, 12);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(100, 20);
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             //
             // Label43
             //
             this.Label43.Location = new System.Drawing.Point(12, 12);
             this.Label43.Name = "Label43";
             this.Label43.Size = new System.Drawing.Size(100, 20);
-            this.Label43.Text = "Label43";
+            this.Label43.Text = "料金項目別集計";
             //
             // btn_back
             //

@@ -288,7 +288,7 @@ namespace EvviZo
             this.GroupBox1.Location = new System.Drawing.Point(12, 12);
             this.GroupBox1.Name = "GroupBox1";
             this.GroupBox1.Size = new System.Drawing.Size(1240, 150);
-            this.GroupBox1.Text = "GroupBox1";
+            this.GroupBox1.Text = "集計条件";
             //
             // Panel1
             //
@@ -319,7 +319,7 @@ namespace EvviZo
             this.gbx_output.Location = new System.Drawing.Point(12, 636);
             this.gbx_output.Name = "gbx_output";
             this.gbx_output.Size = new System.Drawing.Size(500, 80);
-            this.gbx_output.Text = "output";
+            this.gbx_output.Text = "ファイル出力";
             //
             // gbx_clipboard
             //
@@ -328,7 +328,7 @@ namespace EvviZo
             this.gbx_clipboard.Location = new System.Drawing.Point(520, 636);
             this.gbx_clipboard.Name = "gbx_clipboard";
             this.gbx_clipboard.Size = new System.Drawing.Size(300, 80);
-            this.gbx_clipboard.Text = "clipboard";
+            this.gbx_clipboard.Text = "クリップボード";
             //
             // btn_dummy
             //
@@ -342,49 +342,49 @@ namespace EvviZo
             this.Label8.Location = new System.Drawing.Point(936, 636);
             this.Label8.Name = "Label8";
             this.Label8.Size = new System.Drawing.Size(100, 20);
-            this.Label8.Text = "Label8";
+            this.Label8.Text = "";
             //
             // Label14
             //
             this.Label14.Location = new System.Drawing.Point(1044, 636);
             this.Label14.Name = "Label14";
             this.Label14.Size = new System.Drawing.Size(100, 20);
-            this.Label14.Text = "Label14";
+            this.Label14.Text = "";
             //
             // Label11
             //
             this.Label11.Location = new System.Drawing.Point(1152, 636);
             this.Label11.Name = "Label11";
             this.Label11.Size = new System.Drawing.Size(100, 20);
-            this.Label11.Text = "Label11";
+            this.Label11.Text = "";
             //
             // Label13
             //
             this.Label13.Location = new System.Drawing.Point(12, 724);
             this.Label13.Name = "Label13";
             this.Label13.Size = new System.Drawing.Size(100, 20);
-            this.Label13.Text = "Label13";
+            this.Label13.Text = "";
             //
             // Label10
             //
             this.Label10.Location = new System.Drawing.Point(120, 724);
             this.Label10.Name = "Label10";
             this.Label10.Size = new System.Drawing.Size(100, 20);
-            this.Label10.Text = "Label10";
+            this.Label10.Text = "";
             //
             // Label12
             //
             this.Label12.Location = new System.Drawing.Point(228, 724);
             this.Label12.Name = "Label12";
             this.Label12.Size = new System.Drawing.Size(100, 20);
-            this.Label12.Text = "Label12";
+            this.Label12.Text = "";
             //
             // Label9
             //
             this.Label9.Location = new System.Drawing.Point(336, 724);
             this.Label9.Name = "Label9";
             this.Label9.Size = new System.Drawing.Size(100, 20);
-            this.Label9.Text = "Label9";
+            this.Label9.Text = "";
             //
             // GroupBox2
             //
@@ -395,7 +395,7 @@ namespace EvviZo
             this.GroupBox2.Location = new System.Drawing.Point(12, 12);
             this.GroupBox2.Name = "GroupBox2";
             this.GroupBox2.Size = new System.Drawing.Size(450, 60);
-            this.GroupBox2.Text = "GroupBox2";
+            this.GroupBox2.Text = "来院区分";
             //
             // Panel2
             //
@@ -438,7 +438,7 @@ namespace EvviZo
             this.Label5.Location = new System.Drawing.Point(308, 12);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(100, 20);
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             //
             // rbtn_new_cust_visit
             //
@@ -513,7 +513,7 @@ namespace EvviZo
             this.Label43.Location = new System.Drawing.Point(12, 12);
             this.Label43.Name = "Label43";
             this.Label43.Size = new System.Drawing.Size(100, 20);
-            this.Label43.Text = "Label43";
+            this.Label43.Text = "来院数集計";
             //
             // btn_back
             //
@@ -576,14 +576,14 @@ namespace EvviZo
             this.Label6.Location = new System.Drawing.Point(120, 12);
             this.Label6.Name = "Label6";
             this.Label6.Size = new System.Drawing.Size(100, 20);
-            this.Label6.Text = "Label6";
+            this.Label6.Text = "";
             //
             // Label4
             //
             this.Label4.Location = new System.Drawing.Point(228, 12);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(100, 20);
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             //
             // lbl_pet_count_caption
             //
@@ -604,7 +604,7 @@ namespace EvviZo
             this.Label1.Location = new System.Drawing.Point(120, 12);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(100, 20);
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "";
             //
             // btn_output_xls
             //
@@ -625,7 +625,7 @@ namespace EvviZo
             this.Label2.Location = new System.Drawing.Point(12, 12);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(100, 20);
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             //
             // btn_copy_clipboard
             //

@@ -45,14 +45,14 @@ namespace EvviZo
             this.btn_home.Location = new System.Drawing.Point(12, 12);
             this.btn_home.Name = "btn_home";
             this.btn_home.Size = new System.Drawing.Size(100, 30);
-            this.btn_home.Text = "Home";
+            this.btn_home.Text = "ホーム";
             //
             // lbl_info_product_account
             //
             this.lbl_info_product_account.Location = new System.Drawing.Point(120, 12);
             this.lbl_info_product_account.Name = "lbl_info_product_account";
             this.lbl_info_product_account.Size = new System.Drawing.Size(100, 20);
-            this.lbl_info_product_account.Text = "info product account";
+            this.lbl_info_product_account.Text = "";
             //
             // pnl_spreadsheet
             //
@@ -66,56 +66,56 @@ namespace EvviZo
             this.Label8.Location = new System.Drawing.Point(536, 12);
             this.Label8.Name = "Label8";
             this.Label8.Size = new System.Drawing.Size(100, 20);
-            this.Label8.Text = "Label8";
+            this.Label8.Text = "";
             //
             // Label1
             //
             this.Label1.Location = new System.Drawing.Point(644, 12);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(100, 20);
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "";
             //
             // Label5
             //
             this.Label5.Location = new System.Drawing.Point(752, 12);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(100, 20);
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             //
             // GroupBox1
             //
             this.GroupBox1.Location = new System.Drawing.Point(12, 100);
             this.GroupBox1.Name = "GroupBox1";
             this.GroupBox1.Size = new System.Drawing.Size(300, 150);
-            this.GroupBox1.Text = "GroupBox1";
+            this.GroupBox1.Text = "";
             //
             // Label10
             //
             this.Label10.Location = new System.Drawing.Point(320, 100);
             this.Label10.Name = "Label10";
             this.Label10.Size = new System.Drawing.Size(100, 20);
-            this.Label10.Text = "Label10";
+            this.Label10.Text = "";
             //
             // Label13
             //
             this.Label13.Location = new System.Drawing.Point(428, 100);
             this.Label13.Name = "Label13";
             this.Label13.Size = new System.Drawing.Size(100, 20);
-            this.Label13.Text = "Label13";
+            this.Label13.Text = "";
             //
             // Label12
             //
             this.Label12.Location = new System.Drawing.Point(536, 100);
             this.Label12.Name = "Label12";
             this.Label12.Size = new System.Drawing.Size(100, 20);
-            this.Label12.Text = "Label12";
+            this.Label12.Text = "";
             //
             // Label11
             //
             this.Label11.Location = new System.Drawing.Point(644, 100);
             this.Label11.Name = "Label11";
             this.Label11.Size = new System.Drawing.Size(100, 20);
-            this.Label11.Text = "Label11";
+            this.Label11.Text = "";
             //
             // pnl_biz_analysis
             //
@@ -133,14 +133,14 @@ namespace EvviZo
             this.Label14.Location = new System.Drawing.Point(620, 258);
             this.Label14.Name = "Label14";
             this.Label14.Size = new System.Drawing.Size(100, 20);
-            this.Label14.Text = "Label14";
+            this.Label14.Text = "";
             //
             // GroupBox2
             //
             this.GroupBox2.Location = new System.Drawing.Point(12, 426);
             this.GroupBox2.Name = "GroupBox2";
             this.GroupBox2.Size = new System.Drawing.Size(300, 150);
-            this.GroupBox2.Text = "GroupBox2";
+            this.GroupBox2.Text = "";
             //
             // Panel3
             //
@@ -153,7 +153,7 @@ namespace EvviZo
             this.Label4.Location = new System.Drawing.Point(628, 426);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(100, 20);
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             //
             // Panel1
             //
@@ -166,63 +166,63 @@ namespace EvviZo
             this.Label2.Location = new System.Drawing.Point(320, 634);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(100, 20);
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             //
             // Label43
             //
             this.Label43.Location = new System.Drawing.Point(428, 634);
             this.Label43.Name = "Label43";
             this.Label43.Size = new System.Drawing.Size(100, 20);
-            this.Label43.Text = "Label43";
+            this.Label43.Text = "";
             //
             // btn_dummy
             //
             this.btn_dummy.Location = new System.Drawing.Point(536, 634);
             this.btn_dummy.Name = "btn_dummy";
             this.btn_dummy.Size = new System.Drawing.Size(100, 30);
-            this.btn_dummy.Text = "dummy";
+            this.btn_dummy.Text = "";
             //
             // btn_spreadsheet
             //
             this.btn_spreadsheet.Location = new System.Drawing.Point(12, 12);
             this.btn_spreadsheet.Name = "btn_spreadsheet";
             this.btn_spreadsheet.Size = new System.Drawing.Size(160, 30);
-            this.btn_spreadsheet.Text = "Spreadsheet";
+            this.btn_spreadsheet.Text = "売上集計";
             //
             // btn_biz_repeat
             //
             this.btn_biz_repeat.Location = new System.Drawing.Point(12, 12);
             this.btn_biz_repeat.Name = "btn_biz_repeat";
             this.btn_biz_repeat.Size = new System.Drawing.Size(160, 30);
-            this.btn_biz_repeat.Text = "Repeat visits";
+            this.btn_biz_repeat.Text = "リピート分析";
             //
             // btn_biz_ryokin_no_aggr
             //
             this.btn_biz_ryokin_no_aggr.Location = new System.Drawing.Point(180, 12);
             this.btn_biz_ryokin_no_aggr.Name = "btn_biz_ryokin_no_aggr";
             this.btn_biz_ryokin_no_aggr.Size = new System.Drawing.Size(160, 30);
-            this.btn_biz_ryokin_no_aggr.Text = "Fee item aggregation";
+            this.btn_biz_ryokin_no_aggr.Text = "料金項目別集計";
             //
             // btn_biz_sales_by_item_by_month
             //
             this.btn_biz_sales_by_item_by_month.Location = new System.Drawing.Point(348, 12);
             this.btn_biz_sales_by_item_by_month.Name = "btn_biz_sales_by_item_by_month";
             this.btn_biz_sales_by_item_by_month.Size = new System.Drawing.Size(160, 30);
-            this.btn_biz_sales_by_item_by_month.Text = "Sales by item by month";
+            this.btn_biz_sales_by_item_by_month.Text = "月別 項目別売上";
             //
             // btn_biz_sales_custlist
             //
             this.btn_biz_sales_custlist.Location = new System.Drawing.Point(12, 50);
             this.btn_biz_sales_custlist.Name = "btn_biz_sales_custlist";
             this.btn_biz_sales_custlist.Size = new System.Drawing.Size(160, 30);
-            this.btn_biz_sales_custlist.Text = "Customers by fee item";
+            this.btn_biz_sales_custlist.Text = "料金項目別 飼主・ペット一覧";
             //
             // btn_biz_visit_count
             //
             this.btn_biz_visit_count.Location = new System.Drawing.Point(180, 50);
             this.btn_biz_visit_count.Name = "btn_biz_visit_count";
             this.btn_biz_visit_count.Size = new System.Drawing.Size(160, 30);
-            this.btn_biz_visit_count.Text = "Visit count";
+            this.btn_biz_visit_count.Text = "来院数集計";
             //
             // FormSales
             //
@@ -250,7 +250,7 @@ namespace EvviZo
             this.Controls.Add(this.Label43);
             this.Controls.Add(this.btn_dummy);
             this.Name = "FormSales";
-            this.Text = "FormSales";
+            this.Text = "売上・分析";
             this.pnl_spreadsheet.ResumeLayout(false);
             this.pnl_biz_analysis.ResumeLayout(false);
             this.ResumeLayout(false);

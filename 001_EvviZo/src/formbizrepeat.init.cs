@@ -49,7 +49,7 @@ namespace EvviZo
             this.Label43.Location = new System.Drawing.Point(12, 12);
             this.Label43.Name = "Label43";
             this.Label43.Size = new System.Drawing.Size(100, 20);
-            this.Label43.Text = "Label43";
+            this.Label43.Text = "リピート分析";
             //
             // GroupBox1
             //
@@ -57,14 +57,14 @@ namespace EvviZo
             this.GroupBox1.Location = new System.Drawing.Point(12, 40);
             this.GroupBox1.Name = "GroupBox1";
             this.GroupBox1.Size = new System.Drawing.Size(960, 400);
-            this.GroupBox1.Text = "GroupBox1";
+            this.GroupBox1.Text = "";
             //
             // GroupBox2
             //
             this.GroupBox2.Location = new System.Drawing.Point(12, 448);
             this.GroupBox2.Name = "GroupBox2";
             this.GroupBox2.Size = new System.Drawing.Size(300, 150);
-            this.GroupBox2.Text = "GroupBox2";
+            this.GroupBox2.Text = "";
             //
             // btn_back
             //
@@ -84,7 +84,7 @@ namespace EvviZo
             this.GroupBox3.Location = new System.Drawing.Point(12, 656);
             this.GroupBox3.Name = "GroupBox3";
             this.GroupBox3.Size = new System.Drawing.Size(300, 150);
-            this.GroupBox3.Text = "GroupBox3";
+            this.GroupBox3.Text = "";
             //
             // cbx_petkind
             //
@@ -97,21 +97,21 @@ namespace EvviZo
             this.cbx_alive_only.Location = new System.Drawing.Point(488, 656);
             this.cbx_alive_only.Name = "cbx_alive_only";
             this.cbx_alive_only.Size = new System.Drawing.Size(140, 22);
-            this.cbx_alive_only.Text = "alive only";
+            this.cbx_alive_only.Text = "生存のみ";
             //
             // rbtn_order_visit_count
             //
             this.rbtn_order_visit_count.Location = new System.Drawing.Point(636, 656);
             this.rbtn_order_visit_count.Name = "rbtn_order_visit_count";
             this.rbtn_order_visit_count.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_order_visit_count.Text = "order visit count";
+            this.rbtn_order_visit_count.Text = "来院回数順";
             //
             // rbtn_order_cust_no
             //
             this.rbtn_order_cust_no.Location = new System.Drawing.Point(784, 656);
             this.rbtn_order_cust_no.Name = "rbtn_order_cust_no";
             this.rbtn_order_cust_no.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_order_cust_no.Text = "order cust no";
+            this.rbtn_order_cust_no.Text = "顧客番号順";
             //
             // Panel1
             //
@@ -124,21 +124,21 @@ namespace EvviZo
             this.lbl_search_msg.Location = new System.Drawing.Point(320, 814);
             this.lbl_search_msg.Name = "lbl_search_msg";
             this.lbl_search_msg.Size = new System.Drawing.Size(100, 20);
-            this.lbl_search_msg.Text = "search msg";
+            this.lbl_search_msg.Text = "";
             //
             // rbtn_visit
             //
             this.rbtn_visit.Location = new System.Drawing.Point(428, 814);
             this.rbtn_visit.Name = "rbtn_visit";
             this.rbtn_visit.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_visit.Text = "visit";
+            this.rbtn_visit.Text = "来院";
             //
             // rbtn_none_visit
             //
             this.rbtn_none_visit.Location = new System.Drawing.Point(576, 814);
             this.rbtn_none_visit.Name = "rbtn_none_visit";
             this.rbtn_none_visit.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_none_visit.Text = "none visit";
+            this.rbtn_none_visit.Text = "未来院";
             //
             // Panel4
             //
@@ -157,7 +157,7 @@ namespace EvviZo
             this.RadioButton5.Location = new System.Drawing.Point(388, 1022);
             this.RadioButton5.Name = "RadioButton5";
             this.RadioButton5.Size = new System.Drawing.Size(140, 22);
-            this.RadioButton5.Text = "RadioButton5";
+            this.RadioButton5.Text = "";
             //
             // NumericUpDown3
             //
@@ -170,7 +170,7 @@ namespace EvviZo
             this.Label2.Location = new System.Drawing.Point(604, 1022);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(100, 20);
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             //
             // tbx_enddate
             //
@@ -209,14 +209,14 @@ namespace EvviZo
             this.Label14.Location = new System.Drawing.Point(616, 1230);
             this.Label14.Name = "Label14";
             this.Label14.Size = new System.Drawing.Size(100, 20);
-            this.Label14.Text = "Label14";
+            this.Label14.Text = "";
             //
             // Label1
             //
             this.Label1.Location = new System.Drawing.Point(724, 1230);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(100, 20);
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "";
             //
             // btn_aggr
             //
@@ -231,14 +231,14 @@ namespace EvviZo
             this.Label3.Location = new System.Drawing.Point(12, 1438);
             this.Label3.Name = "Label3";
             this.Label3.Size = new System.Drawing.Size(100, 20);
-            this.Label3.Text = "Label3";
+            this.Label3.Text = "";
             //
             // rbtn_visit_consec
             //
             this.rbtn_visit_consec.Location = new System.Drawing.Point(120, 1438);
             this.rbtn_visit_consec.Name = "rbtn_visit_consec";
             this.rbtn_visit_consec.Size = new System.Drawing.Size(140, 22);
-            this.rbtn_visit_consec.Text = "visit consec";
+            this.rbtn_visit_consec.Text = "連続来院";
             //
             // Panel3
             //
@@ -251,7 +251,7 @@ namespace EvviZo
             this.Label4.Location = new System.Drawing.Point(576, 1438);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(100, 20);
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             //
             // c1fg_searchlist
             //
