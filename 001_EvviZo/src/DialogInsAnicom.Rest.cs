@@ -125,7 +125,7 @@ namespace EvviZo
 			this.btn_ok.Location = new Point(8, 24);
 			this.btn_ok.Size = new Size(110, 28);
 			this.btn_ok.Name = "btn_ok";
-			this.btn_ok.Text = "ok";
+			this.btn_ok.Text = "OK";
 			this.btn_ok.TabIndex = 0;
 			this.btn_ok.UseVisualStyleBackColor = true;
 			this.pnl_btns.Controls.Add(this.btn_ok);
@@ -153,7 +153,7 @@ namespace EvviZo
 			this.lbl_msg_err.Location = new Point(362, 24);
 			this.lbl_msg_err.Size = new Size(110, 20);
 			this.lbl_msg_err.Name = "lbl_msg_err";
-			this.lbl_msg_err.Text = "msg_err";
+			this.lbl_msg_err.Text = "";
 			this.lbl_msg_err.TabIndex = 3;
 			this.pnl_btns.Controls.Add(this.lbl_msg_err);
 			//
@@ -162,7 +162,7 @@ namespace EvviZo
 			this.btn_cancel.Location = new Point(8, 54);
 			this.btn_cancel.Size = new Size(110, 28);
 			this.btn_cancel.Name = "btn_cancel";
-			this.btn_cancel.Text = "cancel";
+			this.btn_cancel.Text = "キャンセル";
 			this.btn_cancel.TabIndex = 4;
 			this.btn_cancel.UseVisualStyleBackColor = true;
 			this.pnl_btns.Controls.Add(this.btn_cancel);
@@ -172,7 +172,7 @@ namespace EvviZo
 			this.btn_close.Location = new Point(126, 54);
 			this.btn_close.Size = new Size(110, 28);
 			this.btn_close.Name = "btn_close";
-			this.btn_close.Text = "close";
+			this.btn_close.Text = "閉じる";
 			this.btn_close.TabIndex = 5;
 			this.btn_close.UseVisualStyleBackColor = true;
 			this.pnl_btns.Controls.Add(this.btn_close);
@@ -182,7 +182,7 @@ namespace EvviZo
 			this.lbl_insurance_corp_plan.Location = new Point(244, 54);
 			this.lbl_insurance_corp_plan.Size = new Size(110, 20);
 			this.lbl_insurance_corp_plan.Name = "lbl_insurance_corp_plan";
-			this.lbl_insurance_corp_plan.Text = "insurance_corp_plan";
+			this.lbl_insurance_corp_plan.Text = "";
 			this.lbl_insurance_corp_plan.TabIndex = 6;
 			this.pnl_btns.Controls.Add(this.lbl_insurance_corp_plan);
 			//
@@ -209,7 +209,7 @@ namespace EvviZo
 			this.lbl_info_op.Location = new Point(8, 24);
 			this.lbl_info_op.Size = new Size(110, 20);
 			this.lbl_info_op.Name = "lbl_info_op";
-			this.lbl_info_op.Text = "info_op";
+			this.lbl_info_op.Text = "";
 			this.lbl_info_op.TabIndex = 0;
 			this.pnl_date_exempt.Controls.Add(this.lbl_info_op);
 			//
@@ -218,7 +218,7 @@ namespace EvviZo
 			this.btn_today.Location = new Point(126, 24);
 			this.btn_today.Size = new Size(110, 28);
 			this.btn_today.Name = "btn_today";
-			this.btn_today.Text = "today";
+			this.btn_today.Text = "今日";
 			this.btn_today.TabIndex = 1;
 			this.btn_today.UseVisualStyleBackColor = true;
 			this.pnl_date_exempt.Controls.Add(this.btn_today);
@@ -228,7 +228,7 @@ namespace EvviZo
 			this.btn_yesterday.Location = new Point(244, 24);
 			this.btn_yesterday.Size = new Size(110, 28);
 			this.btn_yesterday.Name = "btn_yesterday";
-			this.btn_yesterday.Text = "yesterday";
+			this.btn_yesterday.Text = "昨日";
 			this.btn_yesterday.TabIndex = 2;
 			this.btn_yesterday.UseVisualStyleBackColor = true;
 			this.pnl_date_exempt.Controls.Add(this.btn_yesterday);
@@ -238,7 +238,7 @@ namespace EvviZo
 			this.btn_lastweek.Location = new Point(362, 24);
 			this.btn_lastweek.Size = new Size(110, 28);
 			this.btn_lastweek.Name = "btn_lastweek";
-			this.btn_lastweek.Text = "lastweek";
+			this.btn_lastweek.Text = "1週間前";
 			this.btn_lastweek.TabIndex = 3;
 			this.btn_lastweek.UseVisualStyleBackColor = true;
 			this.pnl_date_exempt.Controls.Add(this.btn_lastweek);
@@ -248,7 +248,7 @@ namespace EvviZo
 			this.btn_lastmonth.Location = new Point(8, 54);
 			this.btn_lastmonth.Size = new Size(110, 28);
 			this.btn_lastmonth.Name = "btn_lastmonth";
-			this.btn_lastmonth.Text = "lastmonth";
+			this.btn_lastmonth.Text = "1か月前";
 			this.btn_lastmonth.TabIndex = 4;
 			this.btn_lastmonth.UseVisualStyleBackColor = true;
 			this.pnl_date_exempt.Controls.Add(this.btn_lastmonth);
@@ -258,7 +258,7 @@ namespace EvviZo
 			this.Label17.Location = new Point(126, 54);
 			this.Label17.Size = new Size(110, 20);
 			this.Label17.Name = "Label17";
-			this.Label17.Text = "Label17";
+			this.Label17.Text = "";
 			this.Label17.TabIndex = 5;
 			this.pnl_date_exempt.Controls.Add(this.Label17);
 			//
@@ -267,7 +267,7 @@ namespace EvviZo
 			this.Label18.Location = new Point(244, 54);
 			this.Label18.Size = new Size(110, 20);
 			this.Label18.Name = "Label18";
-			this.Label18.Text = "Label18";
+			this.Label18.Text = "";
 			this.Label18.TabIndex = 6;
 			this.pnl_date_exempt.Controls.Add(this.Label18);
 			//
@@ -285,7 +285,7 @@ namespace EvviZo
 			this.lbl_info_outpatient.Location = new Point(8, 24);
 			this.lbl_info_outpatient.Size = new Size(110, 20);
 			this.lbl_info_outpatient.Name = "lbl_info_outpatient";
-			this.lbl_info_outpatient.Text = "info_outpatient";
+			this.lbl_info_outpatient.Text = "";
 			this.lbl_info_outpatient.TabIndex = 0;
 			this.Panel1.Controls.Add(this.lbl_info_outpatient);
 			//
@@ -294,7 +294,7 @@ namespace EvviZo
 			this.rbtn_inpatient.Location = new Point(126, 24);
 			this.rbtn_inpatient.Size = new Size(110, 22);
 			this.rbtn_inpatient.Name = "rbtn_inpatient";
-			this.rbtn_inpatient.Text = "inpatient";
+			this.rbtn_inpatient.Text = "入院";
 			this.rbtn_inpatient.TabIndex = 1;
 			this.Panel1.Controls.Add(this.rbtn_inpatient);
 			//
@@ -303,7 +303,7 @@ namespace EvviZo
 			this.rbtn_outpatient.Location = new Point(244, 24);
 			this.rbtn_outpatient.Size = new Size(110, 22);
 			this.rbtn_outpatient.Name = "rbtn_outpatient";
-			this.rbtn_outpatient.Text = "outpatient";
+			this.rbtn_outpatient.Text = "通院";
 			this.rbtn_outpatient.TabIndex = 2;
 			this.Panel1.Controls.Add(this.rbtn_outpatient);
 			//
@@ -312,7 +312,7 @@ namespace EvviZo
 			this.btn_discharge_date.Location = new Point(362, 24);
 			this.btn_discharge_date.Size = new Size(110, 28);
 			this.btn_discharge_date.Name = "btn_discharge_date";
-			this.btn_discharge_date.Text = "discharge_date";
+			this.btn_discharge_date.Text = "カレンダー";
 			this.btn_discharge_date.TabIndex = 3;
 			this.btn_discharge_date.UseVisualStyleBackColor = true;
 			this.Panel1.Controls.Add(this.btn_discharge_date);
@@ -322,7 +322,7 @@ namespace EvviZo
 			this.lbl_cap_outpatient_date.Location = new Point(8, 54);
 			this.lbl_cap_outpatient_date.Size = new Size(110, 20);
 			this.lbl_cap_outpatient_date.Name = "lbl_cap_outpatient_date";
-			this.lbl_cap_outpatient_date.Text = "cap_outpatient_date";
+			this.lbl_cap_outpatient_date.Text = "通院日";
 			this.lbl_cap_outpatient_date.TabIndex = 4;
 			this.Panel1.Controls.Add(this.lbl_cap_outpatient_date);
 			//
@@ -331,7 +331,7 @@ namespace EvviZo
 			this.btn_inpatient_date.Location = new Point(126, 54);
 			this.btn_inpatient_date.Size = new Size(110, 28);
 			this.btn_inpatient_date.Name = "btn_inpatient_date";
-			this.btn_inpatient_date.Text = "inpatient_date";
+			this.btn_inpatient_date.Text = "カレンダー";
 			this.btn_inpatient_date.TabIndex = 5;
 			this.btn_inpatient_date.UseVisualStyleBackColor = true;
 			this.Panel1.Controls.Add(this.btn_inpatient_date);
@@ -357,7 +357,7 @@ namespace EvviZo
 			this.lbl_cap_inpatient_date.Location = new Point(8, 84);
 			this.lbl_cap_inpatient_date.Size = new Size(110, 20);
 			this.lbl_cap_inpatient_date.Name = "lbl_cap_inpatient_date";
-			this.lbl_cap_inpatient_date.Text = "cap_inpatient_date";
+			this.lbl_cap_inpatient_date.Text = "入院日";
 			this.lbl_cap_inpatient_date.TabIndex = 8;
 			this.Panel1.Controls.Add(this.lbl_cap_inpatient_date);
 			//
@@ -366,7 +366,7 @@ namespace EvviZo
 			this.btn_outpatient_date.Location = new Point(126, 84);
 			this.btn_outpatient_date.Size = new Size(110, 28);
 			this.btn_outpatient_date.Name = "btn_outpatient_date";
-			this.btn_outpatient_date.Text = "outpatient_date";
+			this.btn_outpatient_date.Text = "カレンダー";
 			this.btn_outpatient_date.TabIndex = 9;
 			this.btn_outpatient_date.UseVisualStyleBackColor = true;
 			this.Panel1.Controls.Add(this.btn_outpatient_date);
@@ -376,7 +376,7 @@ namespace EvviZo
 			this.lbl_info_inpatient.Location = new Point(244, 84);
 			this.lbl_info_inpatient.Size = new Size(110, 20);
 			this.lbl_info_inpatient.Name = "lbl_info_inpatient";
-			this.lbl_info_inpatient.Text = "info_inpatient";
+			this.lbl_info_inpatient.Text = "";
 			this.lbl_info_inpatient.TabIndex = 10;
 			this.Panel1.Controls.Add(this.lbl_info_inpatient);
 			//
@@ -385,7 +385,7 @@ namespace EvviZo
 			this.lbl_cap_discharge_date.Location = new Point(362, 84);
 			this.lbl_cap_discharge_date.Size = new Size(110, 20);
 			this.lbl_cap_discharge_date.Name = "lbl_cap_discharge_date";
-			this.lbl_cap_discharge_date.Text = "cap_discharge_date";
+			this.lbl_cap_discharge_date.Text = "退院日";
 			this.lbl_cap_discharge_date.TabIndex = 11;
 			this.Panel1.Controls.Add(this.lbl_cap_discharge_date);
 			//
@@ -402,7 +402,7 @@ namespace EvviZo
 			this.lbl_outpatient_back.Location = new Point(126, 114);
 			this.lbl_outpatient_back.Size = new Size(110, 20);
 			this.lbl_outpatient_back.Name = "lbl_outpatient_back";
-			this.lbl_outpatient_back.Text = "outpatient_back";
+			this.lbl_outpatient_back.Text = "";
 			this.lbl_outpatient_back.TabIndex = 13;
 			this.Panel1.Controls.Add(this.lbl_outpatient_back);
 			//
@@ -411,7 +411,7 @@ namespace EvviZo
 			this.lbl_inpatient_back.Location = new Point(244, 114);
 			this.lbl_inpatient_back.Size = new Size(110, 20);
 			this.lbl_inpatient_back.Name = "lbl_inpatient_back";
-			this.lbl_inpatient_back.Text = "inpatient_back";
+			this.lbl_inpatient_back.Text = "";
 			this.lbl_inpatient_back.TabIndex = 14;
 			this.Panel1.Controls.Add(this.lbl_inpatient_back);
 			//
@@ -428,7 +428,7 @@ namespace EvviZo
 			this.lbl_exempt_cap.Location = new Point(8, 144);
 			this.lbl_exempt_cap.Size = new Size(110, 20);
 			this.lbl_exempt_cap.Name = "lbl_exempt_cap";
-			this.lbl_exempt_cap.Text = "exempt_cap";
+			this.lbl_exempt_cap.Text = "免責";
 			this.lbl_exempt_cap.TabIndex = 16;
 			this.Panel1.Controls.Add(this.lbl_exempt_cap);
 			//
@@ -437,7 +437,7 @@ namespace EvviZo
 			this.lbl_onsetdate_cap.Location = new Point(126, 144);
 			this.lbl_onsetdate_cap.Size = new Size(110, 20);
 			this.lbl_onsetdate_cap.Name = "lbl_onsetdate_cap";
-			this.lbl_onsetdate_cap.Text = "onsetdate_cap";
+			this.lbl_onsetdate_cap.Text = "発症日";
 			this.lbl_onsetdate_cap.TabIndex = 17;
 			this.Panel1.Controls.Add(this.lbl_onsetdate_cap);
 			//
@@ -446,7 +446,7 @@ namespace EvviZo
 			this.cbx_op.Location = new Point(244, 144);
 			this.cbx_op.Size = new Size(110, 22);
 			this.cbx_op.Name = "cbx_op";
-			this.cbx_op.Text = "op";
+			this.cbx_op.Text = "手術";
 			this.cbx_op.TabIndex = 18;
 			this.Panel1.Controls.Add(this.cbx_op);
 			//
@@ -455,7 +455,7 @@ namespace EvviZo
 			this.btn_occur_date.Location = new Point(362, 144);
 			this.btn_occur_date.Size = new Size(110, 28);
 			this.btn_occur_date.Name = "btn_occur_date";
-			this.btn_occur_date.Text = "occur_date";
+			this.btn_occur_date.Text = "カレンダー";
 			this.btn_occur_date.TabIndex = 19;
 			this.btn_occur_date.UseVisualStyleBackColor = true;
 			this.Panel1.Controls.Add(this.btn_occur_date);
@@ -465,7 +465,7 @@ namespace EvviZo
 			this.btn_op_date.Location = new Point(8, 174);
 			this.btn_op_date.Size = new Size(110, 28);
 			this.btn_op_date.Name = "btn_op_date";
-			this.btn_op_date.Text = "op_date";
+			this.btn_op_date.Text = "カレンダー";
 			this.btn_op_date.TabIndex = 20;
 			this.btn_op_date.UseVisualStyleBackColor = true;
 			this.Panel1.Controls.Add(this.btn_op_date);
@@ -475,7 +475,7 @@ namespace EvviZo
 			this.lbl_cap_op_date.Location = new Point(126, 174);
 			this.lbl_cap_op_date.Size = new Size(110, 20);
 			this.lbl_cap_op_date.Name = "lbl_cap_op_date";
-			this.lbl_cap_op_date.Text = "cap_op_date";
+			this.lbl_cap_op_date.Text = "手術日";
 			this.lbl_cap_op_date.TabIndex = 21;
 			this.Panel1.Controls.Add(this.lbl_cap_op_date);
 			//
@@ -493,7 +493,7 @@ namespace EvviZo
 			this.gbx_exempt.Size = new Size(480, 230);
 			this.gbx_exempt.AutoSize = false;
 			this.gbx_exempt.Name = "gbx_exempt";
-			this.gbx_exempt.Text = "exempt";
+			this.gbx_exempt.Text = "免責";
 			this.gbx_exempt.TabIndex = 4;
 			this.Controls.Add(this.gbx_exempt);
 			//
@@ -510,7 +510,7 @@ namespace EvviZo
 			this.cbx_exempt8.Location = new Point(126, 24);
 			this.cbx_exempt8.Size = new Size(110, 22);
 			this.cbx_exempt8.Name = "cbx_exempt8";
-			this.cbx_exempt8.Text = "exempt8";
+			this.cbx_exempt8.Text = "その他";
 			this.cbx_exempt8.TabIndex = 1;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt8);
 			//
@@ -519,7 +519,7 @@ namespace EvviZo
 			this.cbx_exempt4.Location = new Point(244, 24);
 			this.cbx_exempt4.Size = new Size(110, 22);
 			this.cbx_exempt4.Name = "cbx_exempt4";
-			this.cbx_exempt4.Text = "exempt4";
+			this.cbx_exempt4.Text = "";
 			this.cbx_exempt4.TabIndex = 2;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt4);
 			//
@@ -528,7 +528,7 @@ namespace EvviZo
 			this.cbx_exempt7.Location = new Point(362, 24);
 			this.cbx_exempt7.Size = new Size(110, 22);
 			this.cbx_exempt7.Name = "cbx_exempt7";
-			this.cbx_exempt7.Text = "exempt7";
+			this.cbx_exempt7.Text = "";
 			this.cbx_exempt7.TabIndex = 3;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt7);
 			//
@@ -537,7 +537,7 @@ namespace EvviZo
 			this.cbx_exempt3.Location = new Point(8, 54);
 			this.cbx_exempt3.Size = new Size(110, 22);
 			this.cbx_exempt3.Name = "cbx_exempt3";
-			this.cbx_exempt3.Text = "exempt3";
+			this.cbx_exempt3.Text = "";
 			this.cbx_exempt3.TabIndex = 4;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt3);
 			//
@@ -546,7 +546,7 @@ namespace EvviZo
 			this.cbx_exempt6.Location = new Point(126, 54);
 			this.cbx_exempt6.Size = new Size(110, 22);
 			this.cbx_exempt6.Name = "cbx_exempt6";
-			this.cbx_exempt6.Text = "exempt6";
+			this.cbx_exempt6.Text = "";
 			this.cbx_exempt6.TabIndex = 5;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt6);
 			//
@@ -555,7 +555,7 @@ namespace EvviZo
 			this.cbx_exempt2.Location = new Point(244, 54);
 			this.cbx_exempt2.Size = new Size(110, 22);
 			this.cbx_exempt2.Name = "cbx_exempt2";
-			this.cbx_exempt2.Text = "exempt2";
+			this.cbx_exempt2.Text = "";
 			this.cbx_exempt2.TabIndex = 6;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt2);
 			//
@@ -564,7 +564,7 @@ namespace EvviZo
 			this.cbx_exempt5.Location = new Point(362, 54);
 			this.cbx_exempt5.Size = new Size(110, 22);
 			this.cbx_exempt5.Name = "cbx_exempt5";
-			this.cbx_exempt5.Text = "exempt5";
+			this.cbx_exempt5.Text = "";
 			this.cbx_exempt5.TabIndex = 7;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt5);
 			//
@@ -573,7 +573,7 @@ namespace EvviZo
 			this.cbx_exempt1.Location = new Point(8, 84);
 			this.cbx_exempt1.Size = new Size(110, 22);
 			this.cbx_exempt1.Name = "cbx_exempt1";
-			this.cbx_exempt1.Text = "exempt1";
+			this.cbx_exempt1.Text = "";
 			this.cbx_exempt1.TabIndex = 8;
 			this.gbx_exempt.Controls.Add(this.cbx_exempt1);
 			//
@@ -582,7 +582,7 @@ namespace EvviZo
 			this.lbl_op_back.Location = new Point(126, 84);
 			this.lbl_op_back.Size = new Size(110, 20);
 			this.lbl_op_back.Name = "lbl_op_back";
-			this.lbl_op_back.Text = "op_back";
+			this.lbl_op_back.Text = "";
 			this.lbl_op_back.TabIndex = 9;
 			this.gbx_exempt.Controls.Add(this.lbl_op_back);
 			//
@@ -591,7 +591,7 @@ namespace EvviZo
 			this.lbl_insurance_no.Location = new Point(244, 84);
 			this.lbl_insurance_no.Size = new Size(110, 20);
 			this.lbl_insurance_no.Name = "lbl_insurance_no";
-			this.lbl_insurance_no.Text = "insurance_no";
+			this.lbl_insurance_no.Text = "";
 			this.lbl_insurance_no.TabIndex = 10;
 			this.gbx_exempt.Controls.Add(this.lbl_insurance_no);
 			//
@@ -600,7 +600,7 @@ namespace EvviZo
 			this.lbl_code.Location = new Point(362, 84);
 			this.lbl_code.Size = new Size(110, 20);
 			this.lbl_code.Name = "lbl_code";
-			this.lbl_code.Text = "code";
+			this.lbl_code.Text = "";
 			this.lbl_code.TabIndex = 11;
 			this.gbx_exempt.Controls.Add(this.lbl_code);
 			//
@@ -609,7 +609,7 @@ namespace EvviZo
 			this.Label23.Location = new Point(8, 114);
 			this.Label23.Size = new Size(110, 20);
 			this.Label23.Name = "Label23";
-			this.Label23.Text = "Label23";
+			this.Label23.Text = "";
 			this.Label23.TabIndex = 12;
 			this.gbx_exempt.Controls.Add(this.Label23);
 			//
@@ -618,7 +618,7 @@ namespace EvviZo
 			this.Label24.Location = new Point(126, 114);
 			this.Label24.Size = new Size(110, 20);
 			this.Label24.Name = "Label24";
-			this.Label24.Text = "Label24";
+			this.Label24.Text = "";
 			this.Label24.TabIndex = 13;
 			this.gbx_exempt.Controls.Add(this.Label24);
 			//
@@ -636,7 +636,7 @@ namespace EvviZo
 			this.Label4.Location = new Point(8, 24);
 			this.Label4.Size = new Size(110, 20);
 			this.Label4.Name = "Label4";
-			this.Label4.Text = "Label4";
+			this.Label4.Text = "承認番号";
 			this.Label4.TabIndex = 0;
 			this.pnl_approval_no.Controls.Add(this.Label4);
 			//
@@ -653,7 +653,7 @@ namespace EvviZo
 			this.btn_get_approval_no.Location = new Point(244, 24);
 			this.btn_get_approval_no.Size = new Size(110, 28);
 			this.btn_get_approval_no.Name = "btn_get_approval_no";
-			this.btn_get_approval_no.Text = "get_approval_no";
+			this.btn_get_approval_no.Text = "承認番号取得";
 			this.btn_get_approval_no.TabIndex = 2;
 			this.btn_get_approval_no.UseVisualStyleBackColor = true;
 			this.pnl_approval_no.Controls.Add(this.btn_get_approval_no);
@@ -681,7 +681,7 @@ namespace EvviZo
 			this.Label5.Location = new Point(8, 24);
 			this.Label5.Size = new Size(110, 20);
 			this.Label5.Name = "Label5";
-			this.Label5.Text = "Label5";
+			this.Label5.Text = "";
 			this.Label5.TabIndex = 0;
 			this.pnl_msg1.Controls.Add(this.Label5);
 			//
@@ -690,7 +690,7 @@ namespace EvviZo
 			this.lbl_msg1.Location = new Point(126, 24);
 			this.lbl_msg1.Size = new Size(110, 20);
 			this.lbl_msg1.Name = "lbl_msg1";
-			this.lbl_msg1.Text = "msg1";
+			this.lbl_msg1.Text = "";
 			this.lbl_msg1.TabIndex = 1;
 			this.pnl_msg1.Controls.Add(this.lbl_msg1);
 			//
@@ -708,7 +708,7 @@ namespace EvviZo
 			this.lbl_msg2.Location = new Point(8, 24);
 			this.lbl_msg2.Size = new Size(110, 20);
 			this.lbl_msg2.Name = "lbl_msg2";
-			this.lbl_msg2.Text = "msg2";
+			this.lbl_msg2.Text = "";
 			this.lbl_msg2.TabIndex = 0;
 			this.pnl_msg2.Controls.Add(this.lbl_msg2);
 			//
@@ -717,7 +717,7 @@ namespace EvviZo
 			this.Label6.Location = new Point(126, 24);
 			this.Label6.Size = new Size(110, 20);
 			this.Label6.Name = "Label6";
-			this.Label6.Text = "Label6";
+			this.Label6.Text = "";
 			this.Label6.TabIndex = 1;
 			this.pnl_msg2.Controls.Add(this.Label6);
 			//
@@ -735,7 +735,7 @@ namespace EvviZo
 			this.lbl_msg3_cap.Location = new Point(8, 24);
 			this.lbl_msg3_cap.Size = new Size(110, 20);
 			this.lbl_msg3_cap.Name = "lbl_msg3_cap";
-			this.lbl_msg3_cap.Text = "msg3_cap";
+			this.lbl_msg3_cap.Text = "";
 			this.lbl_msg3_cap.TabIndex = 0;
 			this.pnl_msg3.Controls.Add(this.lbl_msg3_cap);
 			//
@@ -744,7 +744,7 @@ namespace EvviZo
 			this.lbl_msg3.Location = new Point(126, 24);
 			this.lbl_msg3.Size = new Size(110, 20);
 			this.lbl_msg3.Name = "lbl_msg3";
-			this.lbl_msg3.Text = "msg3";
+			this.lbl_msg3.Text = "";
 			this.lbl_msg3.TabIndex = 1;
 			this.pnl_msg3.Controls.Add(this.lbl_msg3);
 			//
@@ -762,7 +762,7 @@ namespace EvviZo
 			this.lbl_coverage_rate_fromweb.Location = new Point(8, 24);
 			this.lbl_coverage_rate_fromweb.Size = new Size(110, 20);
 			this.lbl_coverage_rate_fromweb.Name = "lbl_coverage_rate_fromweb";
-			this.lbl_coverage_rate_fromweb.Text = "coverage_rate_fromweb";
+			this.lbl_coverage_rate_fromweb.Text = "";
 			this.lbl_coverage_rate_fromweb.TabIndex = 0;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_coverage_rate_fromweb);
 			//
@@ -771,7 +771,7 @@ namespace EvviZo
 			this.Label13.Location = new Point(126, 24);
 			this.Label13.Size = new Size(110, 20);
 			this.Label13.Name = "Label13";
-			this.Label13.Text = "Label13";
+			this.Label13.Text = "";
 			this.Label13.TabIndex = 1;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.Label13);
 			//
@@ -780,7 +780,7 @@ namespace EvviZo
 			this.lbl_none_approval_no.Location = new Point(244, 24);
 			this.lbl_none_approval_no.Size = new Size(110, 20);
 			this.lbl_none_approval_no.Name = "lbl_none_approval_no";
-			this.lbl_none_approval_no.Text = "none_approval_no";
+			this.lbl_none_approval_no.Text = "承認番号なし";
 			this.lbl_none_approval_no.TabIndex = 2;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_none_approval_no);
 			//
@@ -789,7 +789,7 @@ namespace EvviZo
 			this.Label1.Location = new Point(362, 24);
 			this.Label1.Size = new Size(110, 20);
 			this.Label1.Name = "Label1";
-			this.Label1.Text = "Label1";
+			this.Label1.Text = "";
 			this.Label1.TabIndex = 3;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.Label1);
 			//
@@ -798,7 +798,7 @@ namespace EvviZo
 			this.Label2.Location = new Point(8, 54);
 			this.Label2.Size = new Size(110, 20);
 			this.Label2.Name = "Label2";
-			this.Label2.Text = "Label2";
+			this.Label2.Text = "";
 			this.Label2.TabIndex = 4;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.Label2);
 			//
@@ -816,7 +816,7 @@ namespace EvviZo
 			this.lbl_info1.Location = new Point(8, 24);
 			this.lbl_info1.Size = new Size(110, 20);
 			this.lbl_info1.Name = "lbl_info1";
-			this.lbl_info1.Text = "info1";
+			this.lbl_info1.Text = "";
 			this.lbl_info1.TabIndex = 0;
 			this.pnl_info.Controls.Add(this.lbl_info1);
 			//
@@ -825,7 +825,7 @@ namespace EvviZo
 			this.lbl_info2.Location = new Point(126, 24);
 			this.lbl_info2.Size = new Size(110, 20);
 			this.lbl_info2.Name = "lbl_info2";
-			this.lbl_info2.Text = "info2";
+			this.lbl_info2.Text = "";
 			this.lbl_info2.TabIndex = 1;
 			this.pnl_info.Controls.Add(this.lbl_info2);
 			//
@@ -842,7 +842,7 @@ namespace EvviZo
 			this.btn_do_last_sales.Location = new Point(362, 24);
 			this.btn_do_last_sales.Size = new Size(110, 28);
 			this.btn_do_last_sales.Name = "btn_do_last_sales";
-			this.btn_do_last_sales.Text = "do_last_sales";
+			this.btn_do_last_sales.Text = "前回と同じ";
 			this.btn_do_last_sales.TabIndex = 3;
 			this.btn_do_last_sales.UseVisualStyleBackColor = true;
 			this.pnl_info.Controls.Add(this.btn_do_last_sales);
@@ -888,7 +888,7 @@ namespace EvviZo
 			this.Label3.Location = new Point(8, 24);
 			this.Label3.Size = new Size(110, 20);
 			this.Label3.Name = "Label3";
-			this.Label3.Text = "Label3";
+			this.Label3.Text = "";
 			this.Label3.TabIndex = 0;
 			this.pnl_sales_edit.Controls.Add(this.Label3);
 			//
@@ -897,7 +897,7 @@ namespace EvviZo
 			this.Label8.Location = new Point(126, 24);
 			this.Label8.Size = new Size(110, 20);
 			this.Label8.Name = "Label8";
-			this.Label8.Text = "Label8";
+			this.Label8.Text = "";
 			this.Label8.TabIndex = 1;
 			this.pnl_sales_edit.Controls.Add(this.Label8);
 			//
@@ -906,7 +906,7 @@ namespace EvviZo
 			this.Label7.Location = new Point(244, 24);
 			this.Label7.Size = new Size(110, 20);
 			this.Label7.Name = "Label7";
-			this.Label7.Text = "Label7";
+			this.Label7.Text = "";
 			this.Label7.TabIndex = 2;
 			this.pnl_sales_edit.Controls.Add(this.Label7);
 			//
@@ -915,7 +915,7 @@ namespace EvviZo
 			this.Label9.Location = new Point(362, 24);
 			this.Label9.Size = new Size(110, 20);
 			this.Label9.Name = "Label9";
-			this.Label9.Text = "Label9";
+			this.Label9.Text = "";
 			this.Label9.TabIndex = 3;
 			this.pnl_sales_edit.Controls.Add(this.Label9);
 			//
@@ -924,7 +924,7 @@ namespace EvviZo
 			this.Label11.Location = new Point(8, 54);
 			this.Label11.Size = new Size(110, 20);
 			this.Label11.Name = "Label11";
-			this.Label11.Text = "Label11";
+			this.Label11.Text = "";
 			this.Label11.TabIndex = 4;
 			this.pnl_sales_edit.Controls.Add(this.Label11);
 			//
@@ -933,7 +933,7 @@ namespace EvviZo
 			this.Label10.Location = new Point(126, 54);
 			this.Label10.Size = new Size(110, 20);
 			this.Label10.Name = "Label10";
-			this.Label10.Text = "Label10";
+			this.Label10.Text = "";
 			this.Label10.TabIndex = 5;
 			this.pnl_sales_edit.Controls.Add(this.Label10);
 			//
@@ -942,7 +942,7 @@ namespace EvviZo
 			this.lbl_approval_no_SalesEdit.Location = new Point(244, 54);
 			this.lbl_approval_no_SalesEdit.Size = new Size(110, 20);
 			this.lbl_approval_no_SalesEdit.Name = "lbl_approval_no_SalesEdit";
-			this.lbl_approval_no_SalesEdit.Text = "approval_no_SalesEdit";
+			this.lbl_approval_no_SalesEdit.Text = "";
 			this.lbl_approval_no_SalesEdit.TabIndex = 6;
 			this.pnl_sales_edit.Controls.Add(this.lbl_approval_no_SalesEdit);
 			//
@@ -954,7 +954,7 @@ namespace EvviZo
 			this.AutoScroll = true;
 			this.FormBorderStyle = FormBorderStyle.None;
 			this.Name = "DialogInsAnicom";
-			this.Text = "DialogInsAnicom";
+			this.Text = "アニコム";
 			this.ResumeLayout(false);
 		}
 

@@ -80,7 +80,7 @@ namespace EvviZo
 			this.Label6.Location = new Point(8, 24);
 			this.Label6.Size = new Size(110, 20);
 			this.Label6.Name = "Label6";
-			this.Label6.Text = "Label6";
+			this.Label6.Text = "";
 			this.Label6.TabIndex = 0;
 			this.Controls.Add(this.Label6);
 			//
@@ -89,7 +89,7 @@ namespace EvviZo
 			this.lbl_ins_no_page1.Location = new Point(126, 24);
 			this.lbl_ins_no_page1.Size = new Size(110, 20);
 			this.lbl_ins_no_page1.Name = "lbl_ins_no_page1";
-			this.lbl_ins_no_page1.Text = "ins_no_page1";
+			this.lbl_ins_no_page1.Text = "";
 			this.lbl_ins_no_page1.TabIndex = 1;
 			this.Controls.Add(this.lbl_ins_no_page1);
 			//
@@ -98,7 +98,7 @@ namespace EvviZo
 			this.lbl_code_page1.Location = new Point(244, 24);
 			this.lbl_code_page1.Size = new Size(110, 20);
 			this.lbl_code_page1.Name = "lbl_code_page1";
-			this.lbl_code_page1.Text = "code_page1";
+			this.lbl_code_page1.Text = "";
 			this.lbl_code_page1.TabIndex = 2;
 			this.Controls.Add(this.lbl_code_page1);
 			//
@@ -107,7 +107,7 @@ namespace EvviZo
 			this.Label2.Location = new Point(362, 24);
 			this.Label2.Size = new Size(110, 20);
 			this.Label2.Name = "Label2";
-			this.Label2.Text = "Label2";
+			this.Label2.Text = "";
 			this.Label2.TabIndex = 3;
 			this.Controls.Add(this.Label2);
 			//
@@ -125,7 +125,7 @@ namespace EvviZo
 			this.btn_discharge_date.Location = new Point(8, 24);
 			this.btn_discharge_date.Size = new Size(110, 28);
 			this.btn_discharge_date.Name = "btn_discharge_date";
-			this.btn_discharge_date.Text = "discharge_date";
+			this.btn_discharge_date.Text = "カレンダー";
 			this.btn_discharge_date.TabIndex = 0;
 			this.btn_discharge_date.UseVisualStyleBackColor = true;
 			this.pnl_dates_op.Controls.Add(this.btn_discharge_date);
@@ -135,7 +135,7 @@ namespace EvviZo
 			this.btn_inpatient_date.Location = new Point(126, 24);
 			this.btn_inpatient_date.Size = new Size(110, 28);
 			this.btn_inpatient_date.Name = "btn_inpatient_date";
-			this.btn_inpatient_date.Text = "inpatient_date";
+			this.btn_inpatient_date.Text = "カレンダー";
 			this.btn_inpatient_date.TabIndex = 1;
 			this.btn_inpatient_date.UseVisualStyleBackColor = true;
 			this.pnl_dates_op.Controls.Add(this.btn_inpatient_date);
@@ -161,7 +161,7 @@ namespace EvviZo
 			this.btn_outpatient_date.Location = new Point(8, 54);
 			this.btn_outpatient_date.Size = new Size(110, 28);
 			this.btn_outpatient_date.Name = "btn_outpatient_date";
-			this.btn_outpatient_date.Text = "outpatient_date";
+			this.btn_outpatient_date.Text = "カレンダー";
 			this.btn_outpatient_date.TabIndex = 4;
 			this.btn_outpatient_date.UseVisualStyleBackColor = true;
 			this.pnl_dates_op.Controls.Add(this.btn_outpatient_date);
@@ -171,7 +171,7 @@ namespace EvviZo
 			this.lbl_info_inpatient.Location = new Point(126, 54);
 			this.lbl_info_inpatient.Size = new Size(110, 20);
 			this.lbl_info_inpatient.Name = "lbl_info_inpatient";
-			this.lbl_info_inpatient.Text = "info_inpatient";
+			this.lbl_info_inpatient.Text = "";
 			this.lbl_info_inpatient.TabIndex = 5;
 			this.pnl_dates_op.Controls.Add(this.lbl_info_inpatient);
 			//
@@ -188,7 +188,7 @@ namespace EvviZo
 			this.rbtn_inpatient.Location = new Point(362, 54);
 			this.rbtn_inpatient.Size = new Size(110, 22);
 			this.rbtn_inpatient.Name = "rbtn_inpatient";
-			this.rbtn_inpatient.Text = "inpatient";
+			this.rbtn_inpatient.Text = "入院";
 			this.rbtn_inpatient.TabIndex = 7;
 			this.pnl_dates_op.Controls.Add(this.rbtn_inpatient);
 			//
@@ -197,7 +197,7 @@ namespace EvviZo
 			this.rbtn_outpatient.Location = new Point(8, 84);
 			this.rbtn_outpatient.Size = new Size(110, 22);
 			this.rbtn_outpatient.Name = "rbtn_outpatient";
-			this.rbtn_outpatient.Text = "outpatient";
+			this.rbtn_outpatient.Text = "通院";
 			this.rbtn_outpatient.TabIndex = 8;
 			this.pnl_dates_op.Controls.Add(this.rbtn_outpatient);
 			//
@@ -206,7 +206,7 @@ namespace EvviZo
 			this.lbl_cap_discharge_date.Location = new Point(126, 84);
 			this.lbl_cap_discharge_date.Size = new Size(110, 20);
 			this.lbl_cap_discharge_date.Name = "lbl_cap_discharge_date";
-			this.lbl_cap_discharge_date.Text = "cap_discharge_date";
+			this.lbl_cap_discharge_date.Text = "退院日";
 			this.lbl_cap_discharge_date.TabIndex = 9;
 			this.pnl_dates_op.Controls.Add(this.lbl_cap_discharge_date);
 			//
@@ -215,7 +215,7 @@ namespace EvviZo
 			this.lbl_cap_inpatient_date.Location = new Point(244, 84);
 			this.lbl_cap_inpatient_date.Size = new Size(110, 20);
 			this.lbl_cap_inpatient_date.Name = "lbl_cap_inpatient_date";
-			this.lbl_cap_inpatient_date.Text = "cap_inpatient_date";
+			this.lbl_cap_inpatient_date.Text = "入院日";
 			this.lbl_cap_inpatient_date.TabIndex = 10;
 			this.pnl_dates_op.Controls.Add(this.lbl_cap_inpatient_date);
 			//
@@ -224,7 +224,7 @@ namespace EvviZo
 			this.lbl_cap_outpatient_date.Location = new Point(362, 84);
 			this.lbl_cap_outpatient_date.Size = new Size(110, 20);
 			this.lbl_cap_outpatient_date.Name = "lbl_cap_outpatient_date";
-			this.lbl_cap_outpatient_date.Text = "cap_outpatient_date";
+			this.lbl_cap_outpatient_date.Text = "通院日";
 			this.lbl_cap_outpatient_date.TabIndex = 11;
 			this.pnl_dates_op.Controls.Add(this.lbl_cap_outpatient_date);
 			//
@@ -233,7 +233,7 @@ namespace EvviZo
 			this.lbl_planname.Location = new Point(8, 114);
 			this.lbl_planname.Size = new Size(110, 20);
 			this.lbl_planname.Name = "lbl_planname";
-			this.lbl_planname.Text = "planname";
+			this.lbl_planname.Text = "";
 			this.lbl_planname.TabIndex = 12;
 			this.pnl_dates_op.Controls.Add(this.lbl_planname);
 			//
@@ -242,7 +242,7 @@ namespace EvviZo
 			this.btn_op_date.Location = new Point(126, 114);
 			this.btn_op_date.Size = new Size(110, 28);
 			this.btn_op_date.Name = "btn_op_date";
-			this.btn_op_date.Text = "op_date";
+			this.btn_op_date.Text = "カレンダー";
 			this.btn_op_date.TabIndex = 13;
 			this.btn_op_date.UseVisualStyleBackColor = true;
 			this.pnl_dates_op.Controls.Add(this.btn_op_date);
@@ -260,7 +260,7 @@ namespace EvviZo
 			this.cbx_op.Location = new Point(362, 114);
 			this.cbx_op.Size = new Size(110, 22);
 			this.cbx_op.Name = "cbx_op";
-			this.cbx_op.Text = "op";
+			this.cbx_op.Text = "手術";
 			this.cbx_op.TabIndex = 15;
 			this.pnl_dates_op.Controls.Add(this.cbx_op);
 			//
@@ -269,7 +269,7 @@ namespace EvviZo
 			this.lbl_cap_op_date.Location = new Point(8, 144);
 			this.lbl_cap_op_date.Size = new Size(110, 20);
 			this.lbl_cap_op_date.Name = "lbl_cap_op_date";
-			this.lbl_cap_op_date.Text = "cap_op_date";
+			this.lbl_cap_op_date.Text = "手術日";
 			this.lbl_cap_op_date.TabIndex = 16;
 			this.pnl_dates_op.Controls.Add(this.lbl_cap_op_date);
 			//
@@ -278,7 +278,7 @@ namespace EvviZo
 			this.btn_cancel.Location = new Point(126, 144);
 			this.btn_cancel.Size = new Size(110, 28);
 			this.btn_cancel.Name = "btn_cancel";
-			this.btn_cancel.Text = "cancel";
+			this.btn_cancel.Text = "キャンセル";
 			this.btn_cancel.TabIndex = 17;
 			this.btn_cancel.UseVisualStyleBackColor = true;
 			this.pnl_dates_op.Controls.Add(this.btn_cancel);
@@ -288,7 +288,7 @@ namespace EvviZo
 			this.btn_ok.Location = new Point(244, 144);
 			this.btn_ok.Size = new Size(110, 28);
 			this.btn_ok.Name = "btn_ok";
-			this.btn_ok.Text = "ok";
+			this.btn_ok.Text = "OK";
 			this.btn_ok.TabIndex = 18;
 			this.btn_ok.UseVisualStyleBackColor = true;
 			this.pnl_dates_op.Controls.Add(this.btn_ok);
@@ -316,7 +316,7 @@ namespace EvviZo
 			this.lbl_msg_get_approval_no.Location = new Point(8, 24);
 			this.lbl_msg_get_approval_no.Size = new Size(110, 20);
 			this.lbl_msg_get_approval_no.Name = "lbl_msg_get_approval_no";
-			this.lbl_msg_get_approval_no.Text = "msg_get_approval_no";
+			this.lbl_msg_get_approval_no.Text = "";
 			this.lbl_msg_get_approval_no.TabIndex = 0;
 			this.pnl_page1.Controls.Add(this.lbl_msg_get_approval_no);
 			//
@@ -325,7 +325,7 @@ namespace EvviZo
 			this.btn_get_approval_no.Location = new Point(126, 24);
 			this.btn_get_approval_no.Size = new Size(110, 28);
 			this.btn_get_approval_no.Name = "btn_get_approval_no";
-			this.btn_get_approval_no.Text = "get_approval_no";
+			this.btn_get_approval_no.Text = "承認番号取得";
 			this.btn_get_approval_no.TabIndex = 1;
 			this.btn_get_approval_no.UseVisualStyleBackColor = true;
 			this.pnl_page1.Controls.Add(this.btn_get_approval_no);
@@ -335,7 +335,7 @@ namespace EvviZo
 			this.cbx_ipp_approvaled.Location = new Point(244, 24);
 			this.cbx_ipp_approvaled.Size = new Size(110, 22);
 			this.cbx_ipp_approvaled.Name = "cbx_ipp_approvaled";
-			this.cbx_ipp_approvaled.Text = "ipp_approvaled";
+			this.cbx_ipp_approvaled.Text = "承認済み";
 			this.cbx_ipp_approvaled.TabIndex = 2;
 			this.pnl_page1.Controls.Add(this.cbx_ipp_approvaled);
 			//
@@ -353,7 +353,7 @@ namespace EvviZo
 			this.Label10.Location = new Point(8, 24);
 			this.Label10.Size = new Size(110, 20);
 			this.Label10.Name = "Label10";
-			this.Label10.Text = "Label10";
+			this.Label10.Text = "";
 			this.Label10.TabIndex = 0;
 			this.pnl_msg1.Controls.Add(this.Label10);
 			//
@@ -362,7 +362,7 @@ namespace EvviZo
 			this.lbl_msg1.Location = new Point(126, 24);
 			this.lbl_msg1.Size = new Size(110, 20);
 			this.lbl_msg1.Name = "lbl_msg1";
-			this.lbl_msg1.Text = "msg1";
+			this.lbl_msg1.Text = "";
 			this.lbl_msg1.TabIndex = 1;
 			this.pnl_msg1.Controls.Add(this.lbl_msg1);
 			//
@@ -371,7 +371,7 @@ namespace EvviZo
 			this.lbl_approval_no.Location = new Point(244, 24);
 			this.lbl_approval_no.Size = new Size(110, 20);
 			this.lbl_approval_no.Name = "lbl_approval_no";
-			this.lbl_approval_no.Text = "approval_no";
+			this.lbl_approval_no.Text = "";
 			this.lbl_approval_no.TabIndex = 2;
 			this.pnl_msg1.Controls.Add(this.lbl_approval_no);
 			//
@@ -389,7 +389,7 @@ namespace EvviZo
 			this.lbl_coverage_rate_fromweb.Location = new Point(8, 24);
 			this.lbl_coverage_rate_fromweb.Size = new Size(110, 20);
 			this.lbl_coverage_rate_fromweb.Name = "lbl_coverage_rate_fromweb";
-			this.lbl_coverage_rate_fromweb.Text = "coverage_rate_fromweb";
+			this.lbl_coverage_rate_fromweb.Text = "";
 			this.lbl_coverage_rate_fromweb.TabIndex = 0;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_coverage_rate_fromweb);
 			//
@@ -398,7 +398,7 @@ namespace EvviZo
 			this.Label22.Location = new Point(126, 24);
 			this.Label22.Size = new Size(110, 20);
 			this.Label22.Name = "Label22";
-			this.Label22.Text = "Label22";
+			this.Label22.Text = "";
 			this.Label22.TabIndex = 1;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.Label22);
 			//
@@ -425,7 +425,7 @@ namespace EvviZo
 			this.btn_close.Location = new Point(8, 54);
 			this.btn_close.Size = new Size(110, 28);
 			this.btn_close.Name = "btn_close";
-			this.btn_close.Text = "close";
+			this.btn_close.Text = "閉じる";
 			this.btn_close.TabIndex = 4;
 			this.btn_close.UseVisualStyleBackColor = true;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.btn_close);
@@ -435,7 +435,7 @@ namespace EvviZo
 			this.lbl_msg_err.Location = new Point(126, 54);
 			this.lbl_msg_err.Size = new Size(110, 20);
 			this.lbl_msg_err.Name = "lbl_msg_err";
-			this.lbl_msg_err.Text = "msg_err";
+			this.lbl_msg_err.Text = "";
 			this.lbl_msg_err.TabIndex = 5;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_msg_err);
 			//
@@ -444,7 +444,7 @@ namespace EvviZo
 			this.lbl_info_op.Location = new Point(244, 54);
 			this.lbl_info_op.Size = new Size(110, 20);
 			this.lbl_info_op.Name = "lbl_info_op";
-			this.lbl_info_op.Text = "info_op";
+			this.lbl_info_op.Text = "";
 			this.lbl_info_op.TabIndex = 6;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_info_op);
 			//
@@ -453,7 +453,7 @@ namespace EvviZo
 			this.lbl_info_outpatient.Location = new Point(362, 54);
 			this.lbl_info_outpatient.Size = new Size(110, 20);
 			this.lbl_info_outpatient.Name = "lbl_info_outpatient";
-			this.lbl_info_outpatient.Text = "info_outpatient";
+			this.lbl_info_outpatient.Text = "";
 			this.lbl_info_outpatient.TabIndex = 7;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_info_outpatient);
 			//
@@ -462,7 +462,7 @@ namespace EvviZo
 			this.Label8.Location = new Point(8, 84);
 			this.Label8.Size = new Size(110, 20);
 			this.Label8.Name = "Label8";
-			this.Label8.Text = "Label8";
+			this.Label8.Text = "";
 			this.Label8.TabIndex = 8;
 			this.pnl_coverage_rate_fromweb.Controls.Add(this.Label8);
 			//
@@ -489,7 +489,7 @@ namespace EvviZo
 			this.lbl_info2.Location = new Point(8, 24);
 			this.lbl_info2.Size = new Size(110, 20);
 			this.lbl_info2.Name = "lbl_info2";
-			this.lbl_info2.Text = "info2";
+			this.lbl_info2.Text = "";
 			this.lbl_info2.TabIndex = 0;
 			this.pnl_info.Controls.Add(this.lbl_info2);
 			//
@@ -498,7 +498,7 @@ namespace EvviZo
 			this.lbl_info1.Location = new Point(126, 24);
 			this.lbl_info1.Size = new Size(110, 20);
 			this.lbl_info1.Name = "lbl_info1";
-			this.lbl_info1.Text = "info1";
+			this.lbl_info1.Text = "";
 			this.lbl_info1.TabIndex = 1;
 			this.pnl_info.Controls.Add(this.lbl_info1);
 			//
@@ -516,7 +516,7 @@ namespace EvviZo
 			this.lbl_msg2.Location = new Point(8, 24);
 			this.lbl_msg2.Size = new Size(110, 20);
 			this.lbl_msg2.Name = "lbl_msg2";
-			this.lbl_msg2.Text = "msg2";
+			this.lbl_msg2.Text = "";
 			this.lbl_msg2.TabIndex = 0;
 			this.pnl_msg2.Controls.Add(this.lbl_msg2);
 			//
@@ -525,7 +525,7 @@ namespace EvviZo
 			this.Label3.Location = new Point(126, 24);
 			this.Label3.Size = new Size(110, 20);
 			this.Label3.Name = "Label3";
-			this.Label3.Text = "Label3";
+			this.Label3.Text = "";
 			this.Label3.TabIndex = 1;
 			this.pnl_msg2.Controls.Add(this.Label3);
 			//
@@ -534,7 +534,7 @@ namespace EvviZo
 			this.Label5.Location = new Point(244, 24);
 			this.Label5.Size = new Size(110, 20);
 			this.Label5.Name = "Label5";
-			this.Label5.Text = "Label5";
+			this.Label5.Text = "";
 			this.Label5.TabIndex = 2;
 			this.pnl_msg2.Controls.Add(this.Label5);
 			//
@@ -543,7 +543,7 @@ namespace EvviZo
 			this.Label15.Location = new Point(362, 24);
 			this.Label15.Size = new Size(110, 20);
 			this.Label15.Name = "Label15";
-			this.Label15.Text = "Label15";
+			this.Label15.Text = "";
 			this.Label15.TabIndex = 3;
 			this.pnl_msg2.Controls.Add(this.Label15);
 			//
@@ -587,7 +587,7 @@ namespace EvviZo
 			this.lbl_inpatient_back.Location = new Point(8, 24);
 			this.lbl_inpatient_back.Size = new Size(110, 20);
 			this.lbl_inpatient_back.Name = "lbl_inpatient_back";
-			this.lbl_inpatient_back.Text = "inpatient_back";
+			this.lbl_inpatient_back.Text = "";
 			this.lbl_inpatient_back.TabIndex = 0;
 			this.pnl_op.Controls.Add(this.lbl_inpatient_back);
 			//
@@ -596,7 +596,7 @@ namespace EvviZo
 			this.lbl_outpatient_back.Location = new Point(126, 24);
 			this.lbl_outpatient_back.Size = new Size(110, 20);
 			this.lbl_outpatient_back.Name = "lbl_outpatient_back";
-			this.lbl_outpatient_back.Text = "outpatient_back";
+			this.lbl_outpatient_back.Text = "";
 			this.lbl_outpatient_back.TabIndex = 1;
 			this.pnl_op.Controls.Add(this.lbl_outpatient_back);
 			//
@@ -605,7 +605,7 @@ namespace EvviZo
 			this.lbl_op_back.Location = new Point(244, 24);
 			this.lbl_op_back.Size = new Size(110, 20);
 			this.lbl_op_back.Name = "lbl_op_back";
-			this.lbl_op_back.Text = "op_back";
+			this.lbl_op_back.Text = "";
 			this.lbl_op_back.TabIndex = 2;
 			this.pnl_op.Controls.Add(this.lbl_op_back);
 			//
@@ -617,7 +617,7 @@ namespace EvviZo
 			this.AutoScroll = true;
 			this.FormBorderStyle = FormBorderStyle.None;
 			this.Name = "DialogInsIPet";
-			this.Text = "DialogInsIPet";
+			this.Text = "アイペット";
 			this.ResumeLayout(false);
 		}
 

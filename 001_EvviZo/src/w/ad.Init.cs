@@ -97,7 +97,7 @@ namespace w
             this.lbl_coverage_rate_fromweb.Name = "lbl_coverage_rate_fromweb";
             this.lbl_coverage_rate_fromweb.Size = new Size(110, 20);
             this.lbl_coverage_rate_fromweb.TabIndex = 0;
-            this.lbl_coverage_rate_fromweb.Text = "coverage_rate_fromweb";
+            this.lbl_coverage_rate_fromweb.Text = "";
             this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_coverage_rate_fromweb);
             //
             // Label13
@@ -106,7 +106,7 @@ namespace w
             this.Label13.Name = "Label13";
             this.Label13.Size = new Size(110, 20);
             this.Label13.TabIndex = 1;
-            this.Label13.Text = "Label13";
+            this.Label13.Text = "";
             this.pnl_coverage_rate_fromweb.Controls.Add(this.Label13);
             //
             // lbl_insurance_no
@@ -115,7 +115,7 @@ namespace w
             this.lbl_insurance_no.Name = "lbl_insurance_no";
             this.lbl_insurance_no.Size = new Size(110, 20);
             this.lbl_insurance_no.TabIndex = 2;
-            this.lbl_insurance_no.Text = "insurance_no";
+            this.lbl_insurance_no.Text = "";
             this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_insurance_no);
             //
             // lbl_code
@@ -124,7 +124,7 @@ namespace w
             this.lbl_code.Name = "lbl_code";
             this.lbl_code.Size = new Size(110, 20);
             this.lbl_code.TabIndex = 3;
-            this.lbl_code.Text = "code";
+            this.lbl_code.Text = "";
             this.pnl_coverage_rate_fromweb.Controls.Add(this.lbl_code);
             //
             // Label2
@@ -133,7 +133,7 @@ namespace w
             this.Label2.Name = "Label2";
             this.Label2.Size = new Size(110, 20);
             this.Label2.TabIndex = 4;
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             this.pnl_coverage_rate_fromweb.Controls.Add(this.Label2);
             //
             // pnl_payment_limit
@@ -151,7 +151,7 @@ namespace w
             this.lbl_payment_limit.Name = "lbl_payment_limit";
             this.lbl_payment_limit.Size = new Size(110, 20);
             this.lbl_payment_limit.TabIndex = 0;
-            this.lbl_payment_limit.Text = "payment_limit";
+            this.lbl_payment_limit.Text = "";
             this.pnl_payment_limit.Controls.Add(this.lbl_payment_limit);
             //
             // Label5
@@ -160,7 +160,7 @@ namespace w
             this.Label5.Name = "Label5";
             this.Label5.Size = new Size(110, 20);
             this.Label5.TabIndex = 1;
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             this.pnl_payment_limit.Controls.Add(this.Label5);
             //
             // Label6
@@ -169,7 +169,7 @@ namespace w
             this.Label6.Name = "Label6";
             this.Label6.Size = new Size(110, 20);
             this.Label6.TabIndex = 2;
-            this.Label6.Text = "Label6";
+            this.Label6.Text = "";
             this.pnl_payment_limit.Controls.Add(this.Label6);
             //
             // lbl_approval_no
@@ -178,7 +178,7 @@ namespace w
             this.lbl_approval_no.Name = "lbl_approval_no";
             this.lbl_approval_no.Size = new Size(110, 20);
             this.lbl_approval_no.TabIndex = 3;
-            this.lbl_approval_no.Text = "approval_no";
+            this.lbl_approval_no.Text = "";
             this.pnl_payment_limit.Controls.Add(this.lbl_approval_no);
             //
             // pnl_insurancedata
@@ -196,7 +196,7 @@ namespace w
             this.btn_ok.Name = "btn_ok";
             this.btn_ok.Size = new Size(110, 28);
             this.btn_ok.TabIndex = 0;
-            this.btn_ok.Text = "ok";
+            this.btn_ok.Text = "OK";
             this.btn_ok.UseVisualStyleBackColor = true;
             this.pnl_insurancedata.Controls.Add(this.btn_ok);
             //
@@ -206,7 +206,7 @@ namespace w
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new Size(110, 28);
             this.btn_cancel.TabIndex = 1;
-            this.btn_cancel.Text = "cancel";
+            this.btn_cancel.Text = "キャンセル";
             this.btn_cancel.UseVisualStyleBackColor = true;
             this.pnl_insurancedata.Controls.Add(this.btn_cancel);
             //
@@ -216,7 +216,7 @@ namespace w
             this.Label8.Name = "Label8";
             this.Label8.Size = new Size(110, 20);
             this.Label8.TabIndex = 2;
-            this.Label8.Text = "Label8";
+            this.Label8.Text = "";
             this.pnl_insurancedata.Controls.Add(this.Label8);
             //
             // Label7
@@ -225,7 +225,7 @@ namespace w
             this.Label7.Name = "Label7";
             this.Label7.Size = new Size(110, 20);
             this.Label7.TabIndex = 3;
-            this.Label7.Text = "Label7";
+            this.Label7.Text = "";
             this.pnl_insurancedata.Controls.Add(this.Label7);
             //
             // Label4
@@ -234,7 +234,7 @@ namespace w
             this.Label4.Name = "Label4";
             this.Label4.Size = new Size(110, 20);
             this.Label4.TabIndex = 4;
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             this.pnl_insurancedata.Controls.Add(this.Label4);
             //
             // Label1
@@ -243,7 +243,7 @@ namespace w
             this.Label1.Name = "Label1";
             this.Label1.Size = new Size(110, 20);
             this.Label1.TabIndex = 5;
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "";
             this.pnl_insurancedata.Controls.Add(this.Label1);
             //
             // cbx_op
@@ -252,7 +252,7 @@ namespace w
             this.cbx_op.Name = "cbx_op";
             this.cbx_op.Size = new Size(110, 22);
             this.cbx_op.TabIndex = 6;
-            this.cbx_op.Text = "op";
+            this.cbx_op.Text = "手術";
             this.pnl_insurancedata.Controls.Add(this.cbx_op);
             //
             // rbtn_inpatient
@@ -261,7 +261,7 @@ namespace w
             this.rbtn_inpatient.Name = "rbtn_inpatient";
             this.rbtn_inpatient.Size = new Size(110, 22);
             this.rbtn_inpatient.TabIndex = 7;
-            this.rbtn_inpatient.Text = "inpatient";
+            this.rbtn_inpatient.Text = "入院";
             this.pnl_insurancedata.Controls.Add(this.rbtn_inpatient);
             //
             // rbtn_outpatient
@@ -270,7 +270,7 @@ namespace w
             this.rbtn_outpatient.Name = "rbtn_outpatient";
             this.rbtn_outpatient.Size = new Size(110, 22);
             this.rbtn_outpatient.TabIndex = 8;
-            this.rbtn_outpatient.Text = "outpatient";
+            this.rbtn_outpatient.Text = "通院";
             this.pnl_insurancedata.Controls.Add(this.rbtn_outpatient);
             //
             // btn_discharge_date
@@ -279,7 +279,7 @@ namespace w
             this.btn_discharge_date.Name = "btn_discharge_date";
             this.btn_discharge_date.Size = new Size(110, 28);
             this.btn_discharge_date.TabIndex = 9;
-            this.btn_discharge_date.Text = "discharge_date";
+            this.btn_discharge_date.Text = "カレンダー";
             this.btn_discharge_date.UseVisualStyleBackColor = true;
             this.pnl_insurancedata.Controls.Add(this.btn_discharge_date);
             //
@@ -289,7 +289,7 @@ namespace w
             this.btn_inpatient_date.Name = "btn_inpatient_date";
             this.btn_inpatient_date.Size = new Size(110, 28);
             this.btn_inpatient_date.TabIndex = 10;
-            this.btn_inpatient_date.Text = "inpatient_date";
+            this.btn_inpatient_date.Text = "カレンダー";
             this.btn_inpatient_date.UseVisualStyleBackColor = true;
             this.pnl_insurancedata.Controls.Add(this.btn_inpatient_date);
             //
@@ -315,7 +315,7 @@ namespace w
             this.btn_outpatient_date.Name = "btn_outpatient_date";
             this.btn_outpatient_date.Size = new Size(110, 28);
             this.btn_outpatient_date.TabIndex = 13;
-            this.btn_outpatient_date.Text = "outpatient_date";
+            this.btn_outpatient_date.Text = "カレンダー";
             this.btn_outpatient_date.UseVisualStyleBackColor = true;
             this.pnl_insurancedata.Controls.Add(this.btn_outpatient_date);
             //
@@ -325,7 +325,7 @@ namespace w
             this.lbl_info_inpatient.Name = "lbl_info_inpatient";
             this.lbl_info_inpatient.Size = new Size(110, 20);
             this.lbl_info_inpatient.TabIndex = 14;
-            this.lbl_info_inpatient.Text = "info_inpatient";
+            this.lbl_info_inpatient.Text = "";
             this.pnl_insurancedata.Controls.Add(this.lbl_info_inpatient);
             //
             // tbx_inpatient_date
@@ -342,7 +342,7 @@ namespace w
             this.btn_op_date.Name = "btn_op_date";
             this.btn_op_date.Size = new Size(110, 28);
             this.btn_op_date.TabIndex = 16;
-            this.btn_op_date.Text = "op_date";
+            this.btn_op_date.Text = "カレンダー";
             this.btn_op_date.UseVisualStyleBackColor = true;
             this.pnl_insurancedata.Controls.Add(this.btn_op_date);
             //
@@ -360,7 +360,7 @@ namespace w
             this.lbl_msg1.Name = "lbl_msg1";
             this.lbl_msg1.Size = new Size(110, 20);
             this.lbl_msg1.TabIndex = 18;
-            this.lbl_msg1.Text = "msg1";
+            this.lbl_msg1.Text = "";
             this.pnl_insurancedata.Controls.Add(this.lbl_msg1);
             //
             // lbl_msg2
@@ -369,7 +369,7 @@ namespace w
             this.lbl_msg2.Name = "lbl_msg2";
             this.lbl_msg2.Size = new Size(110, 20);
             this.lbl_msg2.TabIndex = 19;
-            this.lbl_msg2.Text = "msg2";
+            this.lbl_msg2.Text = "";
             this.pnl_insurancedata.Controls.Add(this.lbl_msg2);
             //
             // Label10
@@ -378,7 +378,7 @@ namespace w
             this.Label10.Name = "Label10";
             this.Label10.Size = new Size(110, 20);
             this.Label10.TabIndex = 20;
-            this.Label10.Text = "Label10";
+            this.Label10.Text = "";
             this.pnl_insurancedata.Controls.Add(this.Label10);
             //
             // Label9
@@ -387,7 +387,7 @@ namespace w
             this.Label9.Name = "Label9";
             this.Label9.Size = new Size(110, 20);
             this.Label9.TabIndex = 21;
-            this.Label9.Text = "Label9";
+            this.Label9.Text = "";
             this.pnl_insurancedata.Controls.Add(this.Label9);
             //
             // pnl_btns
@@ -423,7 +423,7 @@ namespace w
             this.lbl_insurance_corp_plan.Name = "lbl_insurance_corp_plan";
             this.lbl_insurance_corp_plan.Size = new Size(110, 20);
             this.lbl_insurance_corp_plan.TabIndex = 2;
-            this.lbl_insurance_corp_plan.Text = "insurance_corp_plan";
+            this.lbl_insurance_corp_plan.Text = "";
             this.pnl_btns.Controls.Add(this.lbl_insurance_corp_plan);
             //
             // pnl_page1
@@ -441,7 +441,7 @@ namespace w
             this.btn_get_approval_no.Name = "btn_get_approval_no";
             this.btn_get_approval_no.Size = new Size(110, 28);
             this.btn_get_approval_no.TabIndex = 0;
-            this.btn_get_approval_no.Text = "get_approval_no";
+            this.btn_get_approval_no.Text = "承認番号取得";
             this.btn_get_approval_no.UseVisualStyleBackColor = true;
             this.pnl_page1.Controls.Add(this.btn_get_approval_no);
             //
@@ -469,7 +469,7 @@ namespace w
             this.Label11.Name = "Label11";
             this.Label11.Size = new Size(110, 20);
             this.Label11.TabIndex = 0;
-            this.Label11.Text = "Label11";
+            this.Label11.Text = "";
             this.pnl_msg1.Controls.Add(this.Label11);
             //
             // lbl_msg_err
@@ -478,7 +478,7 @@ namespace w
             this.lbl_msg_err.Name = "lbl_msg_err";
             this.lbl_msg_err.Size = new Size(110, 20);
             this.lbl_msg_err.TabIndex = 1;
-            this.lbl_msg_err.Text = "msg_err";
+            this.lbl_msg_err.Text = "";
             this.pnl_msg1.Controls.Add(this.lbl_msg_err);
             //
             // btn_close
@@ -487,7 +487,7 @@ namespace w
             this.btn_close.Name = "btn_close";
             this.btn_close.Size = new Size(110, 28);
             this.btn_close.TabIndex = 2;
-            this.btn_close.Text = "close";
+            this.btn_close.Text = "閉じる";
             this.btn_close.UseVisualStyleBackColor = true;
             this.pnl_msg1.Controls.Add(this.btn_close);
             //
@@ -497,7 +497,7 @@ namespace w
             this.lbl_info_op.Name = "lbl_info_op";
             this.lbl_info_op.Size = new Size(110, 20);
             this.lbl_info_op.TabIndex = 3;
-            this.lbl_info_op.Text = "info_op";
+            this.lbl_info_op.Text = "";
             this.pnl_msg1.Controls.Add(this.lbl_info_op);
             //
             // lbl_info_outpatient
@@ -506,7 +506,7 @@ namespace w
             this.lbl_info_outpatient.Name = "lbl_info_outpatient";
             this.lbl_info_outpatient.Size = new Size(110, 20);
             this.lbl_info_outpatient.TabIndex = 4;
-            this.lbl_info_outpatient.Text = "info_outpatient";
+            this.lbl_info_outpatient.Text = "";
             this.pnl_msg1.Controls.Add(this.lbl_info_outpatient);
             //
             // Label12
@@ -515,7 +515,7 @@ namespace w
             this.Label12.Name = "Label12";
             this.Label12.Size = new Size(110, 20);
             this.Label12.TabIndex = 5;
-            this.Label12.Text = "Label12";
+            this.Label12.Text = "";
             this.pnl_msg1.Controls.Add(this.Label12);
             //
             // Label14
@@ -524,7 +524,7 @@ namespace w
             this.Label14.Name = "Label14";
             this.Label14.Size = new Size(110, 20);
             this.Label14.TabIndex = 6;
-            this.Label14.Text = "Label14";
+            this.Label14.Text = "";
             this.pnl_msg1.Controls.Add(this.Label14);
             //
             // Label15
@@ -533,7 +533,7 @@ namespace w
             this.Label15.Name = "Label15";
             this.Label15.Size = new Size(110, 20);
             this.Label15.TabIndex = 7;
-            this.Label15.Text = "Label15";
+            this.Label15.Text = "";
             this.pnl_msg1.Controls.Add(this.Label15);
             //
             // Label3
@@ -542,7 +542,7 @@ namespace w
             this.Label3.Name = "Label3";
             this.Label3.Size = new Size(110, 20);
             this.Label3.TabIndex = 8;
-            this.Label3.Text = "Label3";
+            this.Label3.Text = "";
             this.pnl_msg1.Controls.Add(this.Label3);
             //
             // pnl_web_msg
@@ -569,7 +569,7 @@ namespace w
             this.lbl_info2.Name = "lbl_info2";
             this.lbl_info2.Size = new Size(110, 20);
             this.lbl_info2.TabIndex = 0;
-            this.lbl_info2.Text = "info2";
+            this.lbl_info2.Text = "";
             this.pnl_info.Controls.Add(this.lbl_info2);
             //
             // lbl_info1
@@ -578,7 +578,7 @@ namespace w
             this.lbl_info1.Name = "lbl_info1";
             this.lbl_info1.Size = new Size(110, 20);
             this.lbl_info1.TabIndex = 1;
-            this.lbl_info1.Text = "info1";
+            this.lbl_info1.Text = "";
             this.pnl_info.Controls.Add(this.lbl_info1);
             //
             // lbl_msg2_cap
@@ -587,7 +587,7 @@ namespace w
             this.lbl_msg2_cap.Name = "lbl_msg2_cap";
             this.lbl_msg2_cap.Size = new Size(110, 20);
             this.lbl_msg2_cap.TabIndex = 2;
-            this.lbl_msg2_cap.Text = "msg2_cap";
+            this.lbl_msg2_cap.Text = "";
             this.pnl_info.Controls.Add(this.lbl_msg2_cap);
             //
             // btn_dummy
@@ -596,7 +596,7 @@ namespace w
             this.btn_dummy.Name = "btn_dummy";
             this.btn_dummy.Size = new Size(110, 28);
             this.btn_dummy.TabIndex = 3;
-            this.btn_dummy.Text = "dummy";
+            this.btn_dummy.Text = "";
             this.btn_dummy.UseVisualStyleBackColor = true;
             this.pnl_info.Controls.Add(this.btn_dummy);
             //
@@ -622,7 +622,7 @@ namespace w
             this.lbl_none_approval_no.Name = "lbl_none_approval_no";
             this.lbl_none_approval_no.Size = new Size(110, 20);
             this.lbl_none_approval_no.TabIndex = 6;
-            this.lbl_none_approval_no.Text = "none_approval_no";
+            this.lbl_none_approval_no.Text = "承認番号なし";
             this.pnl_info.Controls.Add(this.lbl_none_approval_no);
             //
             // pnl_sales_edit
@@ -640,7 +640,7 @@ namespace w
             this.Label18.Name = "Label18";
             this.Label18.Size = new Size(110, 20);
             this.Label18.TabIndex = 0;
-            this.Label18.Text = "Label18";
+            this.Label18.Text = "";
             this.pnl_sales_edit.Controls.Add(this.Label18);
             //
             // Label20
@@ -649,7 +649,7 @@ namespace w
             this.Label20.Name = "Label20";
             this.Label20.Size = new Size(110, 20);
             this.Label20.TabIndex = 1;
-            this.Label20.Text = "Label20";
+            this.Label20.Text = "";
             this.pnl_sales_edit.Controls.Add(this.Label20);
             //
             // lbl_approval_no_SalesEdit
@@ -658,7 +658,7 @@ namespace w
             this.lbl_approval_no_SalesEdit.Name = "lbl_approval_no_SalesEdit";
             this.lbl_approval_no_SalesEdit.Size = new Size(110, 20);
             this.lbl_approval_no_SalesEdit.TabIndex = 2;
-            this.lbl_approval_no_SalesEdit.Text = "approval_no_SalesEdit";
+            this.lbl_approval_no_SalesEdit.Text = "";
             this.pnl_sales_edit.Controls.Add(this.lbl_approval_no_SalesEdit);
             //
             // pnl_msg3
@@ -676,7 +676,7 @@ namespace w
             this.lbl_msg3.Name = "lbl_msg3";
             this.lbl_msg3.Size = new Size(110, 20);
             this.lbl_msg3.TabIndex = 0;
-            this.lbl_msg3.Text = "msg3";
+            this.lbl_msg3.Text = "";
             this.pnl_msg3.Controls.Add(this.lbl_msg3);
             //
             // lbl_msg3_cap
@@ -685,7 +685,7 @@ namespace w
             this.lbl_msg3_cap.Name = "lbl_msg3_cap";
             this.lbl_msg3_cap.Size = new Size(110, 20);
             this.lbl_msg3_cap.TabIndex = 1;
-            this.lbl_msg3_cap.Text = "msg3_cap";
+            this.lbl_msg3_cap.Text = "";
             this.pnl_msg3.Controls.Add(this.lbl_msg3_cap);
             //
             // ad
