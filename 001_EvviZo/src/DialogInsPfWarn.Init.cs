@@ -70,7 +70,7 @@ namespace EvviZo
 			this._lbl_msg.Name = "lbl_msg";
 			this._lbl_msg.Size = new Size(120, 20);
 			this._lbl_msg.TabIndex = 5;
-			this._lbl_msg.Text = "msg";
+			this._lbl_msg.Text = "";
 			this._lbl_msg.AutoSize = false;
 			this.Controls.Add(this._lbl_msg);
 			//
@@ -80,7 +80,7 @@ namespace EvviZo
 			this._btn_dummy.Name = "btn_dummy";
 			this._btn_dummy.Size = new Size(90, 28);
 			this._btn_dummy.TabIndex = 6;
-			this._btn_dummy.Text = "dummy";
+			this._btn_dummy.Text = "";
 			this._btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_dummy);
 			//

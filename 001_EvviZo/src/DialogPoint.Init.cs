@@ -133,7 +133,7 @@ namespace EvviZo
 			this._lbl_cur.Name = "lbl_cur";
 			this._lbl_cur.Size = new Size(120, 20);
 			this._lbl_cur.TabIndex = 10;
-			this._lbl_cur.Text = "cur";
+			this._lbl_cur.Text = "";
 			this._lbl_cur.AutoSize = false;
 			this.Controls.Add(this._lbl_cur);
 			//
@@ -153,7 +153,7 @@ namespace EvviZo
 			this._lbl_subtotal.Name = "lbl_subtotal";
 			this._lbl_subtotal.Size = new Size(120, 20);
 			this._lbl_subtotal.TabIndex = 12;
-			this._lbl_subtotal.Text = "subtotal";
+			this._lbl_subtotal.Text = "";
 			this._lbl_subtotal.AutoSize = false;
 			this.Controls.Add(this._lbl_subtotal);
 			//
@@ -163,7 +163,7 @@ namespace EvviZo
 			this._lbl_total.Name = "lbl_total";
 			this._lbl_total.Size = new Size(120, 20);
 			this._lbl_total.TabIndex = 13;
-			this._lbl_total.Text = "total";
+			this._lbl_total.Text = "";
 			this._lbl_total.AutoSize = false;
 			this.Controls.Add(this._lbl_total);
 			//
@@ -191,7 +191,7 @@ namespace EvviZo
 			this._lbl_service.Name = "lbl_service";
 			this._lbl_service.Size = new Size(120, 20);
 			this._lbl_service.TabIndex = 16;
-			this._lbl_service.Text = "service";
+			this._lbl_service.Text = "";
 			this._lbl_service.AutoSize = false;
 			this.Controls.Add(this._lbl_service);
 			//
@@ -209,7 +209,7 @@ namespace EvviZo
 			this._lbl_use.Name = "lbl_use";
 			this._lbl_use.Size = new Size(120, 20);
 			this._lbl_use.TabIndex = 18;
-			this._lbl_use.Text = "use";
+			this._lbl_use.Text = "";
 			this._lbl_use.AutoSize = false;
 			this.Controls.Add(this._lbl_use);
 			//
@@ -219,7 +219,7 @@ namespace EvviZo
 			this._lbl_warn.Name = "lbl_warn";
 			this._lbl_warn.Size = new Size(120, 20);
 			this._lbl_warn.TabIndex = 19;
-			this._lbl_warn.Text = "warn";
+			this._lbl_warn.Text = "使用ポイントが合計ポイントを超えています";
 			this._lbl_warn.AutoSize = false;
 			this.Controls.Add(this._lbl_warn);
 			//

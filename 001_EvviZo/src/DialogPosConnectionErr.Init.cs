@@ -43,7 +43,7 @@ namespace EvviZo
 			this._btn_force_contine.Name = "btn_force_contine";
 			this._btn_force_contine.Size = new Size(90, 28);
 			this._btn_force_contine.TabIndex = 2;
-			this._btn_force_contine.Text = "force_contine";
+			this._btn_force_contine.Text = "続行";
 			this._btn_force_contine.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_force_contine);
 			//
@@ -61,7 +61,7 @@ namespace EvviZo
 			this._lbl_msg1.Name = "lbl_msg1";
 			this._lbl_msg1.Size = new Size(120, 20);
 			this._lbl_msg1.TabIndex = 4;
-			this._lbl_msg1.Text = "msg1";
+			this._lbl_msg1.Text = "POSレジと接続できません。";
 			this._lbl_msg1.AutoSize = false;
 			this.Controls.Add(this._lbl_msg1);
 			//
@@ -71,7 +71,7 @@ namespace EvviZo
 			this._btn_dummy.Name = "btn_dummy";
 			this._btn_dummy.Size = new Size(90, 28);
 			this._btn_dummy.TabIndex = 5;
-			this._btn_dummy.Text = "dummy";
+			this._btn_dummy.Text = "";
 			this._btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_dummy);
 			//
@@ -81,7 +81,7 @@ namespace EvviZo
 			this._lbl_msg2.Name = "lbl_msg2";
 			this._lbl_msg2.Size = new Size(120, 20);
 			this._lbl_msg2.TabIndex = 6;
-			this._lbl_msg2.Text = "msg2";
+			this._lbl_msg2.Text = "";
 			this._lbl_msg2.AutoSize = false;
 			this.Controls.Add(this._lbl_msg2);
 			//
@@ -91,7 +91,7 @@ namespace EvviZo
 			this._cbx_force_contine.Name = "cbx_force_contine";
 			this._cbx_force_contine.Size = new Size(150, 22);
 			this._cbx_force_contine.TabIndex = 7;
-			this._cbx_force_contine.Text = "force_contine";
+			this._cbx_force_contine.Text = "続行する";
 			this._cbx_force_contine.AutoSize = false;
 			this.Controls.Add(this._cbx_force_contine);
 			//
@@ -101,7 +101,7 @@ namespace EvviZo
 			this._lbl_msg3.Name = "lbl_msg3";
 			this._lbl_msg3.Size = new Size(120, 20);
 			this._lbl_msg3.TabIndex = 8;
-			this._lbl_msg3.Text = "msg3";
+			this._lbl_msg3.Text = "";
 			this._lbl_msg3.AutoSize = false;
 			this.Controls.Add(this._lbl_msg3);
 			//

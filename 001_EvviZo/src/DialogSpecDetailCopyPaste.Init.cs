@@ -109,7 +109,7 @@ namespace EvviZo
 			this.lbl_msg2.Name = "lbl_msg2";
 			this.lbl_msg2.Size = new Size(120, 20);
 			this.lbl_msg2.TabIndex = 4;
-			this.lbl_msg2.Text = "msg2";
+			this.lbl_msg2.Text = "";
 			this.lbl_msg2.AutoSize = false;
 			this.Controls.Add(this.lbl_msg2);
 			//
@@ -119,7 +119,7 @@ namespace EvviZo
 			this.cbx_paste_diagnosis.Name = "cbx_paste_diagnosis";
 			this.cbx_paste_diagnosis.Size = new Size(150, 22);
 			this.cbx_paste_diagnosis.TabIndex = 5;
-			this.cbx_paste_diagnosis.Text = "paste_diagnosis";
+			this.cbx_paste_diagnosis.Text = "病名も貼り付ける";
 			this.cbx_paste_diagnosis.AutoSize = false;
 			this.Controls.Add(this.cbx_paste_diagnosis);
 			//
@@ -147,7 +147,7 @@ namespace EvviZo
 			this.lbl_detail_count1.Name = "lbl_detail_count1";
 			this.lbl_detail_count1.Size = new Size(120, 20);
 			this.lbl_detail_count1.TabIndex = 8;
-			this.lbl_detail_count1.Text = "detail_count1";
+			this.lbl_detail_count1.Text = "";
 			this.lbl_detail_count1.AutoSize = false;
 			this.Controls.Add(this.lbl_detail_count1);
 			//
@@ -227,7 +227,7 @@ namespace EvviZo
 			this.lbl_diffmsg.Name = "lbl_diffmsg";
 			this.lbl_diffmsg.Size = new Size(120, 20);
 			this.lbl_diffmsg.TabIndex = 17;
-			this.lbl_diffmsg.Text = "diffmsg";
+			this.lbl_diffmsg.Text = "カルテ番号が異なります";
 			this.lbl_diffmsg.AutoSize = false;
 			this.Controls.Add(this.lbl_diffmsg);
 			//
@@ -265,7 +265,7 @@ namespace EvviZo
 			this.lbl_detail_count2.Name = "lbl_detail_count2";
 			this.lbl_detail_count2.Size = new Size(120, 20);
 			this.lbl_detail_count2.TabIndex = 21;
-			this.lbl_detail_count2.Text = "detail_count2";
+			this.lbl_detail_count2.Text = "";
 			this.lbl_detail_count2.AutoSize = false;
 			this.Controls.Add(this.lbl_detail_count2);
 			//
@@ -303,7 +303,7 @@ namespace EvviZo
 			this.lbl_petname.Name = "lbl_petname";
 			this.lbl_petname.Size = new Size(120, 20);
 			this.lbl_petname.TabIndex = 25;
-			this.lbl_petname.Text = "petname";
+			this.lbl_petname.Text = "";
 			this.lbl_petname.AutoSize = false;
 			this.Controls.Add(this.lbl_petname);
 			//
@@ -341,7 +341,7 @@ namespace EvviZo
 			this.lbl_karte_no.Name = "lbl_karte_no";
 			this.lbl_karte_no.Size = new Size(120, 20);
 			this.lbl_karte_no.TabIndex = 29;
-			this.lbl_karte_no.Text = "karte_no";
+			this.lbl_karte_no.Text = "";
 			this.lbl_karte_no.AutoSize = false;
 			this.Controls.Add(this.lbl_karte_no);
 			//
@@ -379,7 +379,7 @@ namespace EvviZo
 			this.lbl_custname.Name = "lbl_custname";
 			this.lbl_custname.Size = new Size(120, 20);
 			this.lbl_custname.TabIndex = 33;
-			this.lbl_custname.Text = "custname";
+			this.lbl_custname.Text = "";
 			this.lbl_custname.AutoSize = false;
 			this.Controls.Add(this.lbl_custname);
 			//
@@ -407,7 +407,7 @@ namespace EvviZo
 			this.gbx_detaildata.Name = "gbx_detaildata";
 			this.gbx_detaildata.Size = new Size(200, 70);
 			this.gbx_detaildata.TabIndex = 36;
-			this.gbx_detaildata.Text = "detaildata";
+			this.gbx_detaildata.Text = "明細データ";
 			this.Controls.Add(this.gbx_detaildata);
 			//
 			// pnl_diagnosis
@@ -434,7 +434,7 @@ namespace EvviZo
 			this.lbl_diagnosis1.Name = "lbl_diagnosis1";
 			this.lbl_diagnosis1.Size = new Size(120, 20);
 			this.lbl_diagnosis1.TabIndex = 39;
-			this.lbl_diagnosis1.Text = "diagnosis1";
+			this.lbl_diagnosis1.Text = "";
 			this.lbl_diagnosis1.AutoSize = false;
 			this.Controls.Add(this.lbl_diagnosis1);
 			//
@@ -464,7 +464,7 @@ namespace EvviZo
 			this.lbl_diagnosis2.Name = "lbl_diagnosis2";
 			this.lbl_diagnosis2.Size = new Size(120, 20);
 			this.lbl_diagnosis2.TabIndex = 42;
-			this.lbl_diagnosis2.Text = "diagnosis2";
+			this.lbl_diagnosis2.Text = "";
 			this.lbl_diagnosis2.AutoSize = false;
 			this.Controls.Add(this.lbl_diagnosis2);
 			//
@@ -503,7 +503,7 @@ namespace EvviZo
 			this.rbtn_gear.Name = "rbtn_gear";
 			this.rbtn_gear.Size = new Size(150, 22);
 			this.rbtn_gear.TabIndex = 46;
-			this.rbtn_gear.Text = "gear";
+			this.rbtn_gear.Text = "";
 			this.rbtn_gear.AutoSize = false;
 			this.Controls.Add(this.rbtn_gear);
 			//
@@ -513,7 +513,7 @@ namespace EvviZo
 			this.rbtn_not_gear.Name = "rbtn_not_gear";
 			this.rbtn_not_gear.Size = new Size(150, 22);
 			this.rbtn_not_gear.TabIndex = 47;
-			this.rbtn_not_gear.Text = "not_gear";
+			this.rbtn_not_gear.Text = "";
 			this.rbtn_not_gear.AutoSize = false;
 			this.Controls.Add(this.rbtn_not_gear);
 			//

@@ -45,7 +45,7 @@ namespace EvviZo
 			this.btn_sales_list.Name = "btn_sales_list";
 			this.btn_sales_list.Size = new Size(90, 28);
 			this.btn_sales_list.TabIndex = 2;
-			this.btn_sales_list.Text = "sales_list";
+			this.btn_sales_list.Text = "売上一覧";
 			this.btn_sales_list.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_sales_list);
 			//

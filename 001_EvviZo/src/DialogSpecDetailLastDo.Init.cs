@@ -115,7 +115,7 @@ namespace EvviZo
 			this.gbx_detaildata.Name = "gbx_detaildata";
 			this.gbx_detaildata.Size = new Size(200, 70);
 			this.gbx_detaildata.TabIndex = 6;
-			this.gbx_detaildata.Text = "detaildata";
+			this.gbx_detaildata.Text = "明細データ";
 			this.Controls.Add(this.gbx_detaildata);
 			//
 			// Panel5
@@ -160,7 +160,7 @@ namespace EvviZo
 			this.lbl_diagnosis2.Name = "lbl_diagnosis2";
 			this.lbl_diagnosis2.Size = new Size(120, 20);
 			this.lbl_diagnosis2.TabIndex = 11;
-			this.lbl_diagnosis2.Text = "diagnosis2";
+			this.lbl_diagnosis2.Text = "";
 			this.lbl_diagnosis2.AutoSize = false;
 			this.Controls.Add(this.lbl_diagnosis2);
 			//
@@ -170,7 +170,7 @@ namespace EvviZo
 			this.lbl_diagnosis1.Name = "lbl_diagnosis1";
 			this.lbl_diagnosis1.Size = new Size(120, 20);
 			this.lbl_diagnosis1.TabIndex = 12;
-			this.lbl_diagnosis1.Text = "diagnosis1";
+			this.lbl_diagnosis1.Text = "";
 			this.lbl_diagnosis1.AutoSize = false;
 			this.Controls.Add(this.lbl_diagnosis1);
 			//
@@ -208,7 +208,7 @@ namespace EvviZo
 			this.lbl_consultdate.Name = "lbl_consultdate";
 			this.lbl_consultdate.Size = new Size(120, 20);
 			this.lbl_consultdate.TabIndex = 16;
-			this.lbl_consultdate.Text = "consultdate";
+			this.lbl_consultdate.Text = "";
 			this.lbl_consultdate.AutoSize = false;
 			this.Controls.Add(this.lbl_consultdate);
 			//
@@ -246,7 +246,7 @@ namespace EvviZo
 			this.lbl_detail_count.Name = "lbl_detail_count";
 			this.lbl_detail_count.Size = new Size(120, 20);
 			this.lbl_detail_count.TabIndex = 20;
-			this.lbl_detail_count.Text = "detail_count";
+			this.lbl_detail_count.Text = "";
 			this.lbl_detail_count.AutoSize = false;
 			this.Controls.Add(this.lbl_detail_count);
 			//
@@ -284,7 +284,7 @@ namespace EvviZo
 			this.lbl_karte_no.Name = "lbl_karte_no";
 			this.lbl_karte_no.Size = new Size(120, 20);
 			this.lbl_karte_no.TabIndex = 24;
-			this.lbl_karte_no.Text = "karte_no";
+			this.lbl_karte_no.Text = "";
 			this.lbl_karte_no.AutoSize = false;
 			this.Controls.Add(this.lbl_karte_no);
 			//
@@ -322,7 +322,7 @@ namespace EvviZo
 			this.lbl_petname.Name = "lbl_petname";
 			this.lbl_petname.Size = new Size(120, 20);
 			this.lbl_petname.TabIndex = 28;
-			this.lbl_petname.Text = "petname";
+			this.lbl_petname.Text = "";
 			this.lbl_petname.AutoSize = false;
 			this.Controls.Add(this.lbl_petname);
 			//
@@ -360,7 +360,7 @@ namespace EvviZo
 			this.cbx_paste_diagnosis.Name = "cbx_paste_diagnosis";
 			this.cbx_paste_diagnosis.Size = new Size(150, 22);
 			this.cbx_paste_diagnosis.TabIndex = 32;
-			this.cbx_paste_diagnosis.Text = "paste_diagnosis";
+			this.cbx_paste_diagnosis.Text = "病名も貼り付ける";
 			this.cbx_paste_diagnosis.AutoSize = false;
 			this.Controls.Add(this.cbx_paste_diagnosis);
 			//
@@ -407,7 +407,7 @@ namespace EvviZo
 			this.rbtn_gear.Name = "rbtn_gear";
 			this.rbtn_gear.Size = new Size(150, 22);
 			this.rbtn_gear.TabIndex = 37;
-			this.rbtn_gear.Text = "gear";
+			this.rbtn_gear.Text = "";
 			this.rbtn_gear.AutoSize = false;
 			this.Controls.Add(this.rbtn_gear);
 			//
@@ -417,7 +417,7 @@ namespace EvviZo
 			this.rbtn_not_gear.Name = "rbtn_not_gear";
 			this.rbtn_not_gear.Size = new Size(150, 22);
 			this.rbtn_not_gear.TabIndex = 38;
-			this.rbtn_not_gear.Text = "not_gear";
+			this.rbtn_not_gear.Text = "";
 			this.rbtn_not_gear.AutoSize = false;
 			this.Controls.Add(this.rbtn_not_gear);
 			//

@@ -55,7 +55,7 @@ namespace EvviZo
 			this.cbx_disp_all.Name = "cbx_disp_all";
 			this.cbx_disp_all.Size = new Size(150, 22);
 			this.cbx_disp_all.TabIndex = 0;
-			this.cbx_disp_all.Text = "disp_all";
+			this.cbx_disp_all.Text = "すべて表示";
 			this.cbx_disp_all.AutoSize = false;
 			this.Controls.Add(this.cbx_disp_all);
 			//
@@ -109,7 +109,7 @@ namespace EvviZo
 			this.lbl_cust_name.Name = "lbl_cust_name";
 			this.lbl_cust_name.Size = new Size(120, 20);
 			this.lbl_cust_name.TabIndex = 6;
-			this.lbl_cust_name.Text = "cust_name";
+			this.lbl_cust_name.Text = "";
 			this.lbl_cust_name.AutoSize = false;
 			this.Controls.Add(this.lbl_cust_name);
 			//
@@ -148,7 +148,7 @@ namespace EvviZo
 			this.rbtn_gear.Name = "rbtn_gear";
 			this.rbtn_gear.Size = new Size(150, 22);
 			this.rbtn_gear.TabIndex = 10;
-			this.rbtn_gear.Text = "gear";
+			this.rbtn_gear.Text = "";
 			this.rbtn_gear.AutoSize = false;
 			this.Controls.Add(this.rbtn_gear);
 			//
@@ -158,7 +158,7 @@ namespace EvviZo
 			this.rbtn_not_gear.Name = "rbtn_not_gear";
 			this.rbtn_not_gear.Size = new Size(150, 22);
 			this.rbtn_not_gear.TabIndex = 11;
-			this.rbtn_not_gear.Text = "not_gear";
+			this.rbtn_not_gear.Text = "";
 			this.rbtn_not_gear.AutoSize = false;
 			this.Controls.Add(this.rbtn_not_gear);
 			//
@@ -168,7 +168,7 @@ namespace EvviZo
 			this.cbx_paste_diagnosis.Name = "cbx_paste_diagnosis";
 			this.cbx_paste_diagnosis.Size = new Size(150, 22);
 			this.cbx_paste_diagnosis.TabIndex = 12;
-			this.cbx_paste_diagnosis.Text = "paste_diagnosis";
+			this.cbx_paste_diagnosis.Text = "病名も貼り付ける";
 			this.cbx_paste_diagnosis.AutoSize = false;
 			this.Controls.Add(this.cbx_paste_diagnosis);
 			//
@@ -178,7 +178,7 @@ namespace EvviZo
 			this.lbl_paste_date.Name = "lbl_paste_date";
 			this.lbl_paste_date.Size = new Size(120, 20);
 			this.lbl_paste_date.TabIndex = 13;
-			this.lbl_paste_date.Text = "paste_date";
+			this.lbl_paste_date.Text = "";
 			this.lbl_paste_date.AutoSize = false;
 			this.Controls.Add(this.lbl_paste_date);
 			//
@@ -188,7 +188,7 @@ namespace EvviZo
 			this.lbl_paste_count.Name = "lbl_paste_count";
 			this.lbl_paste_count.Size = new Size(120, 20);
 			this.lbl_paste_count.TabIndex = 14;
-			this.lbl_paste_count.Text = "paste_count";
+			this.lbl_paste_count.Text = "";
 			this.lbl_paste_count.AutoSize = false;
 			this.Controls.Add(this.lbl_paste_count);
 			//
@@ -203,13 +203,13 @@ namespace EvviZo
 			// C1DockingTabPage1
 			//
 			this.C1DockingTabPage1.Name = "C1DockingTabPage1";
-			this.C1DockingTabPage1.Text = "C1DockingTabPage1";
+			this.C1DockingTabPage1.Text = "";
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
 			//
 			// C1DockingTabPage2
 			//
 			this.C1DockingTabPage2.Name = "C1DockingTabPage2";
-			this.C1DockingTabPage2.Text = "C1DockingTabPage2";
+			this.C1DockingTabPage2.Text = "";
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
 			//
 			// pnl_sales
@@ -250,7 +250,7 @@ namespace EvviZo
 			this.cbx_est_disp_all.Name = "cbx_est_disp_all";
 			this.cbx_est_disp_all.Size = new Size(150, 22);
 			this.cbx_est_disp_all.TabIndex = 20;
-			this.cbx_est_disp_all.Text = "est_disp_all";
+			this.cbx_est_disp_all.Text = "すべて表示";
 			this.cbx_est_disp_all.AutoSize = false;
 			this.Controls.Add(this.cbx_est_disp_all);
 			//
@@ -260,7 +260,7 @@ namespace EvviZo
 			this.lbl_est_ins_msg1.Name = "lbl_est_ins_msg1";
 			this.lbl_est_ins_msg1.Size = new Size(120, 20);
 			this.lbl_est_ins_msg1.TabIndex = 21;
-			this.lbl_est_ins_msg1.Text = "est_ins_msg1";
+			this.lbl_est_ins_msg1.Text = "";
 			this.lbl_est_ins_msg1.AutoSize = false;
 			this.Controls.Add(this.lbl_est_ins_msg1);
 			//

@@ -76,7 +76,7 @@ namespace EvviZo
 			this._btn_consult_date_dest_calendar.Name = "btn_consult_date_dest_calendar";
 			this._btn_consult_date_dest_calendar.Size = new Size(90, 28);
 			this._btn_consult_date_dest_calendar.TabIndex = 5;
-			this._btn_consult_date_dest_calendar.Text = "consult_date_dest_calendar";
+			this._btn_consult_date_dest_calendar.Text = "カレンダー";
 			this._btn_consult_date_dest_calendar.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_consult_date_dest_calendar);
 			//
@@ -96,7 +96,7 @@ namespace EvviZo
 			this._lbl_consult_date.Name = "lbl_consult_date";
 			this._lbl_consult_date.Size = new Size(120, 20);
 			this._lbl_consult_date.TabIndex = 7;
-			this._lbl_consult_date.Text = "consult_date";
+			this._lbl_consult_date.Text = "";
 			this._lbl_consult_date.AutoSize = false;
 			this.Controls.Add(this._lbl_consult_date);
 			//
@@ -126,7 +126,7 @@ namespace EvviZo
 			this._btn_dummy.Name = "btn_dummy";
 			this._btn_dummy.Size = new Size(90, 28);
 			this._btn_dummy.TabIndex = 10;
-			this._btn_dummy.Text = "dummy";
+			this._btn_dummy.Text = "";
 			this._btn_dummy.UseVisualStyleBackColor = true;
 			this.Controls.Add(this._btn_dummy);
 			//
