@@ -86,7 +86,7 @@ namespace EvviZo
             this.Label5.Location = new System.Drawing.Point(12, 149);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(100, 20);
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             //
             // lbl_warn
             //
@@ -100,7 +100,7 @@ namespace EvviZo
             this.Label6.Location = new System.Drawing.Point(12, 205);
             this.Label6.Name = "Label6";
             this.Label6.Size = new System.Drawing.Size(100, 20);
-            this.Label6.Text = "Label6";
+            this.Label6.Text = "";
             //
             // pnl_spread1
             //
@@ -177,14 +177,14 @@ namespace EvviZo
             this.Label15.Location = new System.Drawing.Point(120, 68);
             this.Label15.Name = "Label15";
             this.Label15.Size = new System.Drawing.Size(100, 20);
-            this.Label15.Text = "Label15";
+            this.Label15.Text = "";
             //
             // Label16
             //
             this.Label16.Location = new System.Drawing.Point(228, 68);
             this.Label16.Name = "Label16";
             this.Label16.Size = new System.Drawing.Size(100, 20);
-            this.Label16.Text = "Label16";
+            this.Label16.Text = "";
             //
             // DialogExecludeSales
             //

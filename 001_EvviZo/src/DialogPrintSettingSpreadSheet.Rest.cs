@@ -507,14 +507,14 @@ namespace EvviZo
             this.lbl_msg_byday.Location = new System.Drawing.Point(220, 42);
             this.lbl_msg_byday.Name = "lbl_msg_byday";
             this.lbl_msg_byday.Size = new System.Drawing.Size(100, 20);
-            this.lbl_msg_byday.Text = "msg byday";
+            this.lbl_msg_byday.Text = "";
             //
             // Label8
             //
             this.Label8.Location = new System.Drawing.Point(12, 12);
             this.Label8.Name = "Label8";
             this.Label8.Size = new System.Drawing.Size(100, 20);
-            this.Label8.Text = "Label8";
+            this.Label8.Text = "";
             //
             // pnl_bymonth
             //
@@ -531,7 +531,7 @@ namespace EvviZo
             this.lbl_msg_bymonth.Location = new System.Drawing.Point(12, 12);
             this.lbl_msg_bymonth.Name = "lbl_msg_bymonth";
             this.lbl_msg_bymonth.Size = new System.Drawing.Size(100, 20);
-            this.lbl_msg_bymonth.Text = "msg bymonth";
+            this.lbl_msg_bymonth.Text = "";
             //
             // cbx_bymonth_byattending
             //
@@ -580,7 +580,7 @@ namespace EvviZo
             this.lbl_msg_byyear.Location = new System.Drawing.Point(160, 12);
             this.lbl_msg_byyear.Name = "lbl_msg_byyear";
             this.lbl_msg_byyear.Size = new System.Drawing.Size(100, 20);
-            this.lbl_msg_byyear.Text = "msg byyear";
+            this.lbl_msg_byyear.Text = "";
             //
             // pnl_unpaid
             //
@@ -603,7 +603,7 @@ namespace EvviZo
             this.Label1.Location = new System.Drawing.Point(160, 12);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(100, 20);
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "";
             //
             // cbx_unpaid_contain_excl_del
             //
@@ -685,7 +685,7 @@ namespace EvviZo
             this.Label2.Location = new System.Drawing.Point(308, 12);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(100, 20);
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             //
             // rbtn_lastmonth
             //
@@ -773,7 +773,7 @@ namespace EvviZo
             this.lbl_info_range.Location = new System.Drawing.Point(12, 146);
             this.lbl_info_range.Name = "lbl_info_range";
             this.lbl_info_range.Size = new System.Drawing.Size(100, 20);
-            this.lbl_info_range.Text = "info range";
+            this.lbl_info_range.Text = "期間を正しく入力してください";
             //
             // tbx_enddate
             //
@@ -828,7 +828,7 @@ namespace EvviZo
             this.gbx_msg.Location = new System.Drawing.Point(12, 12);
             this.gbx_msg.Name = "gbx_msg";
             this.gbx_msg.Size = new System.Drawing.Size(190, 60);
-            this.gbx_msg.Text = "msg";
+            this.gbx_msg.Text = "";
             //
             // gbx_prt_setting
             //

@@ -211,7 +211,7 @@ namespace EvviZo
             this.btn_cancel.Location = new System.Drawing.Point(320, 43);
             this.btn_cancel.Name = "btn_cancel";
             this.btn_cancel.Size = new System.Drawing.Size(100, 30);
-            this.btn_cancel.Text = "Cancel";
+            this.btn_cancel.Text = "キャンセル";
             //
             // lbl_paper_source
             //
@@ -246,28 +246,28 @@ namespace EvviZo
             this.Label1.Location = new System.Drawing.Point(270, 279);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(100, 20);
-            this.Label1.Text = "Label1";
+            this.Label1.Text = "";
             //
             // Label2
             //
             this.Label2.Location = new System.Drawing.Point(12, 307);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(100, 20);
-            this.Label2.Text = "Label2";
+            this.Label2.Text = "";
             //
             // Label4
             //
             this.Label4.Location = new System.Drawing.Point(120, 307);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(100, 20);
-            this.Label4.Text = "Label4";
+            this.Label4.Text = "";
             //
             // btn_prt_property
             //
             this.btn_prt_property.Location = new System.Drawing.Point(228, 307);
             this.btn_prt_property.Name = "btn_prt_property";
             this.btn_prt_property.Size = new System.Drawing.Size(130, 30);
-            this.btn_prt_property.Text = "Properties";
+            this.btn_prt_property.Text = "プロパティ";
             //
             // btn_ok
             //
@@ -281,28 +281,28 @@ namespace EvviZo
             this.Label3.Location = new System.Drawing.Point(120, 345);
             this.Label3.Name = "Label3";
             this.Label3.Size = new System.Drawing.Size(100, 20);
-            this.Label3.Text = "Label3";
+            this.Label3.Text = "";
             //
             // lbl_msg_prtset_load
             //
             this.lbl_msg_prtset_load.Location = new System.Drawing.Point(12, 383);
             this.lbl_msg_prtset_load.Name = "lbl_msg_prtset_load";
             this.lbl_msg_prtset_load.Size = new System.Drawing.Size(250, 20);
-            this.lbl_msg_prtset_load.Text = "Loading...";
+            this.lbl_msg_prtset_load.Text = "印刷設定を読み込んでいます";
             //
             // btn_open_printers
             //
             this.btn_open_printers.Location = new System.Drawing.Point(270, 383);
             this.btn_open_printers.Name = "btn_open_printers";
             this.btn_open_printers.Size = new System.Drawing.Size(130, 30);
-            this.btn_open_printers.Text = "Printers";
+            this.btn_open_printers.Text = "プリンタ";
             //
             // Label5
             //
             this.Label5.Location = new System.Drawing.Point(12, 421);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(100, 20);
-            this.Label5.Text = "Label5";
+            this.Label5.Text = "";
             //
             // gbx_warn
             //
@@ -311,7 +311,7 @@ namespace EvviZo
             this.gbx_warn.Location = new System.Drawing.Point(12, 449);
             this.gbx_warn.Name = "gbx_warn";
             this.gbx_warn.Size = new System.Drawing.Size(420, 60);
-            this.gbx_warn.Text = "warn";
+            this.gbx_warn.Text = "注意";
             //
             // lbl_warn
             //
@@ -325,7 +325,7 @@ namespace EvviZo
             this.Label6.Location = new System.Drawing.Point(120, 12);
             this.Label6.Name = "Label6";
             this.Label6.Size = new System.Drawing.Size(100, 20);
-            this.Label6.Text = "Label6";
+            this.Label6.Text = "";
             //
             // DialogPrinterProperty
             //

@@ -80,7 +80,7 @@ namespace EvviZo
 			this._cbx_copies.Name = "cbx_copies";
 			this._cbx_copies.Size = new Size(150, 22);
 			this._cbx_copies.TabIndex = 5;
-			this._cbx_copies.Text = "copies";
+			this._cbx_copies.Text = "写し(控え)を印刷する";
 			this._cbx_copies.AutoSize = false;
 			this.Controls.Add(this._cbx_copies);
 			//
