@@ -690,7 +690,7 @@ namespace EvviZo
             this.Label3.Name = "Label3";
             this.Label3.Size = new Size(80, 18);
             this.Label3.TabIndex = 2;
-            this.Label3.Text = "Nickname";
+            this.Label3.Text = "ニックネーム";
             //
             // lbl_Debug_pcnickname
             //
@@ -712,7 +712,7 @@ namespace EvviZo
             this.btn_Debug_set_nickname.Name = "btn_Debug_set_nickname";
             this.btn_Debug_set_nickname.Size = new Size(70, 24);
             this.btn_Debug_set_nickname.TabIndex = 5;
-            this.btn_Debug_set_nickname.Text = "Set";
+            this.btn_Debug_set_nickname.Text = "設定";
             this.btn_Debug_set_nickname.UseVisualStyleBackColor = true;
             //
             // btn_DEBUG_usb_rename
@@ -754,7 +754,7 @@ namespace EvviZo
             this.rbtn_Debug_undo_cust.Name = "rbtn_Debug_undo_cust";
             this.rbtn_Debug_undo_cust.Size = new Size(100, 18);
             this.rbtn_Debug_undo_cust.TabIndex = 0;
-            this.rbtn_Debug_undo_cust.Text = "cust";
+            this.rbtn_Debug_undo_cust.Text = "顧客";
             //
             // rbtn_Debug_undo_pet
             //
@@ -762,7 +762,7 @@ namespace EvviZo
             this.rbtn_Debug_undo_pet.Name = "rbtn_Debug_undo_pet";
             this.rbtn_Debug_undo_pet.Size = new Size(100, 18);
             this.rbtn_Debug_undo_pet.TabIndex = 1;
-            this.rbtn_Debug_undo_pet.Text = "pet";
+            this.rbtn_Debug_undo_pet.Text = "ペット";
             //
             // tbx_Debug_undo_id
             //
@@ -777,7 +777,7 @@ namespace EvviZo
             this.btn_Debug_undo.Name = "btn_Debug_undo";
             this.btn_Debug_undo.Size = new Size(80, 24);
             this.btn_Debug_undo.TabIndex = 3;
-            this.btn_Debug_undo.Text = "Undo";
+            this.btn_Debug_undo.Text = "元に戻す";
             this.btn_Debug_undo.UseVisualStyleBackColor = true;
             //
             // Label5
@@ -820,7 +820,7 @@ namespace EvviZo
             this.Label1.Name = "Label1";
             this.Label1.Size = new Size(100, 18);
             this.Label1.TabIndex = 0;
-            this.Label1.Text = "petcone";
+            this.Label1.Text = "";
             //
             // tbx_DEBUG_petcone_ymd
             //
@@ -842,7 +842,7 @@ namespace EvviZo
             this.btn_DEBUG_petcone.Name = "btn_DEBUG_petcone";
             this.btn_DEBUG_petcone.Size = new Size(66, 24);
             this.btn_DEBUG_petcone.TabIndex = 3;
-            this.btn_DEBUG_petcone.Text = "Send";
+            this.btn_DEBUG_petcone.Text = "送信";
             this.btn_DEBUG_petcone.UseVisualStyleBackColor = true;
             //
             // timer_alert
