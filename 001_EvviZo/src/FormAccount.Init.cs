@@ -593,7 +593,7 @@ namespace EvviZo
 			this._btn_do_lastspec.Name = "btn_do_lastspec";
 			this._btn_do_lastspec.Size = new Size(90, 28);
 			this._btn_do_lastspec.TabIndex = 5;
-			this._btn_do_lastspec.Text = "前回Do";
+			this._btn_do_lastspec.Text = "前回明細";
 			this._btn_do_lastspec.UseVisualStyleBackColor = true;
 			this._btn_do_lastspec.Click += new System.EventHandler(this.btn_do_lastspec_Click);
 			this.Controls.Add(this._btn_do_lastspec);
