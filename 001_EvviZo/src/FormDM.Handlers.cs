@@ -4,6 +4,7 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Drawing;
 using System.IO;
+using System.Linq;
 using System.Text;
 using System.Windows.Forms;
 using C1.C1Excel;
@@ -168,12 +169,19 @@ namespace EvviZo
 
 		private void JoinNew(Button button, DmType type)
 		{
-			button.Click += (s, e) => ShowSearchSetting(type, button.Text);
+			button.Click += (s, e) => ShowSearchSetting(type, DmName(button));
 		}
 
 		private void JoinSearched(Button button, DmType type)
 		{
-			button.Click += (s, e) => ShowSearched(type, button.Text);
+			button.Click += (s, e) => ShowSearched(type, DmName(button));
+		}
+
+		// The DM's name: the heading label of the button's panel, else the button's own caption.
+		private static string DmName(Button button)
+		{
+			Label heading = button.Parent == null ? null : button.Parent.Controls.OfType<Label>().FirstOrDefault();
+			return heading != null ? heading.Text : button.Text;
 		}
 
 		private void JoinDate(TextBox box, EventHandler enter, EventHandler leave)

@@ -45,6 +45,7 @@ namespace EvviZo.Tests.Jobs
 
 			Assert.Equal(1, Field<C1DockingTab>(dm, "_c1tab_main").SelectedIndex);
 			Assert.Equal(FormDM.DmType.Nomi, Reflect.Get(dm, "otq"));
+			Assert.Equal("ノミDM", Field<Label>(dm, "_lbl_dm_title").Text);
 			Assert.Equal(2, Field<C1DockingTab>(dm, "_c1tab_dm_search_type").SelectedIndex);
 			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Field<Button>(dm, "_btn_go_serachlist")));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
