@@ -465,6 +465,8 @@ namespace EvviZo
 
 		private void btnAairy_Click(object sender, EventArgs e)
 		{
+			// The pet's allergies are kept in the karte's basic information (DialogEkarteBasicInfo).
+			yY(sender, e);
 		}
 
 		private void btnReloadRep_Click(object sender, EventArgs e)
@@ -1306,6 +1308,9 @@ namespace EvviZo
 
 		private void yR(object sender, EventArgs e)
 		{
+			// The disease name is chosen from the diagnosis list into its box.
+			TextBox sickName = SickNameHi;
+			new DialogDiagnosisList(ref sickName).ShowDialog(this);
 		}
 
 		private void yU(object sender, EventArgs e)

@@ -168,13 +168,14 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(Cursors.Default, karte.Cursor);
 		}
 
-		// Comment, consult delete, ward detail and delete, and the record check each ask for the
-		// licence first; refused, no dialog of theirs opens.
+		// Comment, consult delete, ward detail and delete, the record check and the allergy (in the
+		// basic information) each ask for the licence first; refused, no dialog of theirs opens.
 		[Theory]
 		[InlineData("HistoryButton9")]
 		[InlineData("BDelete")]
 		[InlineData("btnDetailByoto")]
 		[InlineData("ButtonKirokuKakunin")]
+		[InlineData("btnAairy")]
 		public void KarteButtonsAskForTheLicence(string control)
 		{
 			FormConsultHistory karte = OpenPetKarte();
@@ -214,6 +215,17 @@ namespace EvviZo.Tests.Jobs
 				Reflect.Call(keyword, "OnKeyPress", new KeyPressEventArgs((char)Keys.Enter));
 				Assert.Contains(closer.Seen, f => f is DialogEkarteHistoryFilter);
 			}
+		}
+
+		// The disease name's search opens the diagnosis list for its box.
+		[Fact]
+		public void DiseaseNameSearchOpensTheDiagnosisList()
+		{
+			FormConsultHistory karte = OpenPetKarte();
+			List<Form> seen = PressSeen(karte, "SickNameHiSearch");
+
+			Assert.Equal(new[] { "DialogDiagnosisList" }, seen.Select(f => f.GetType().Name));
+			Assert.Equal("", ((TextBox)Reflect.Get(karte, "SickNameHi")).Text);
 		}
 
 		// Shows the dialog as its karte button does, works it once it is up, and closes it.
