@@ -13,8 +13,6 @@ namespace EvviZo.Tests.Jobs
 	// message and opens no entry dialog.
 	public class KartePreventionTests
 	{
-		private const string WacStop = "The type initializer for 'App.Settings.AppConfig' threw an exception.";
-
 		private static FormConsultHistory OpenKarte()
 		{
 			MDIParentStart main = Reflect.ShowScreen(Reflect.Mode("MODE_CONSULTHISTORY"));
@@ -69,7 +67,7 @@ namespace EvviZo.Tests.Jobs
 			});
 
 			Assert.True(choice.is_today);
-			Assert.Equal(new[] { WacStop }, messages);
+			Assert.Equal(new[] { Reflect.WacStop }, messages);
 		}
 
 		// 新規 → 日付指定: the calendar opens, and the picked day goes to the consult check.
@@ -81,7 +79,7 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Click(choice, "lbl_setday_Click");
 			FormSelectConsultDay calendar = Opened<FormSelectConsultDay>(choice.Close);
 
-			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
+			Assert.Equal(new[] { Reflect.WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		[Fact]
@@ -90,7 +88,7 @@ namespace EvviZo.Tests.Jobs
 			FormConsultHistory karte = OpenKarte();
 			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, "nomiDropDownButton_MouseClick", "nomiDropDownButton");
 
-			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
+			Assert.Equal(new[] { Reflect.WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		// The rabies entry first looks whether the day's consult lists a rabies record; that look-up
@@ -101,7 +99,7 @@ namespace EvviZo.Tests.Jobs
 			FormConsultHistory karte = OpenKarte();
 			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, "kyDropDownButton_MouseClick", "kyDropDownButton");
 
-			Assert.Equal(new[] { WacStop, WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
+			Assert.Equal(new[] { Reflect.WacStop, Reflect.WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		// A new exam's calendar carries the exam's key to the exam dialogs' opener.
@@ -116,7 +114,7 @@ namespace EvviZo.Tests.Jobs
 			FormSelectConsultDay calendar = Press<FormSelectConsultDay>(karte, handler, button);
 
 			Assert.Equal(exam, calendar.Tag);
-			Assert.Equal(new[] { WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
+			Assert.Equal(new[] { Reflect.WacStop }, Run(() => PickDay(calendar, "2027/02/10")));
 		}
 
 		// The e-karte's add lists: the chosen kind goes to the consult day the karte shows, whose consult
@@ -136,7 +134,7 @@ namespace EvviZo.Tests.Jobs
 			kinds.SelectedIndex = kind;
 			kinds.DroppedDown = false;
 
-			Assert.Equal(Enumerable.Repeat(WacStop, messages), Run(() => Reflect.Click(karte, list + "_SelectionChangeCommitted")));
+			Assert.Equal(Enumerable.Repeat(Reflect.WacStop, messages), Run(() => Reflect.Click(karte, list + "_SelectionChangeCommitted")));
 		}
 
 		// Each certificate print asks for the licence first; refused, no print setting opens.
@@ -212,7 +210,7 @@ namespace EvviZo.Tests.Jobs
 		public void FilariaReloadStopsAtItsTable()
 		{
 			FormConsultHistory karte = OpenKarte();
-			Assert.Equal(new[] { WacStop }, Run(() => Reflect.Press(Reflect.Get(karte, "fiReloadButton"))));
+			Assert.Equal(new[] { Reflect.WacStop }, Run(() => Reflect.Press(Reflect.Get(karte, "fiReloadButton"))));
 		}
 	}
 }

@@ -51,7 +51,7 @@ namespace EvviZo.Tests.Jobs
 		public void SoapEntryTellsWhenItCannotBeSaved()
 		{
 			DialogEkarteSOAPAddEdit soap = new DialogEkarteSOAPAddEdit(3, 7);
-			List<Exception> stops = ShowDialogWorked(soap, () =>
+			List<Exception> stops = Reflect.ShowDialogWorked(soap, () =>
 			{
 				((TextBox)Reflect.Get(soap, "tbx_subjective")).Text = "食欲がない";
 				((TextBox)Reflect.Get(soap, "tbx_bw")).Text = "4.2";
@@ -101,7 +101,7 @@ namespace EvviZo.Tests.Jobs
 			DialogEkarteMedicalMemo memo = new DialogEkarteMedicalMemo(3, 7, "2026/08/01");
 			Exception saveStop = null;
 			List<Form> seen;
-			List<Exception> loadStops = ShowDialogWorked(memo, () =>
+			List<Exception> loadStops = Reflect.ShowDialogWorked(memo, () =>
 			{
 				((TextBox)Reflect.Get(memo, "tbx_memo")).Text = "経過観察";
 				saveStop = Record.Exception(() => ((Button)Reflect.Get(memo, "btn_ok")).PerformClick());
@@ -114,35 +114,6 @@ namespace EvviZo.Tests.Jobs
 			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
 		}
 
-		private const string WacStop = "The type initializer for 'App.Settings.AppConfig' threw an exception.";
-
-		// The karte as the program opens it for pet 7, showing a day.
-		private static FormConsultHistory OpenPetKarte()
-		{
-			MDIParentStart main;
-			FormConsultHistory karte = OpenKarte(out main);
-			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
-			Reflect.Set(pet, "w", 7);
-			Reflect.Set(karte, "mta", pet);
-			((Label)Reflect.Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";
-			return karte;
-		}
-
-		// Presses the control as the user does; returns the modal forms it opened.
-		private static List<Form> PressSeen(FormConsultHistory karte, string control)
-		{
-			using (ModalCloser closer = new ModalCloser())
-			{
-				Reflect.Press(Reflect.Get(karte, control));
-				return closer.Seen;
-			}
-		}
-
-		private static string MessageOf(Form box)
-		{
-			return Convert.ToString(Reflect.Get(box, "msgbox_text"));
-		}
-
 		// The day alone, the day with the consults before it and the re-check read the day's karte,
 		// whose connection is in w.ac: the karte tells that stop as its own message.
 		[Theory]
@@ -151,10 +122,10 @@ namespace EvviZo.Tests.Jobs
 		[InlineData("BRecheck")]
 		public void ShowingTheDayStopsAtItsConnection(string control)
 		{
-			FormConsultHistory karte = OpenPetKarte();
-			List<Form> seen = PressSeen(karte, control);
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			List<Form> seen = Reflect.PressSeen(karte, control);
 
-			Assert.Equal(new[] { WacStop }, seen.Select(MessageOf));
+			Assert.Equal(new[] { Reflect.WacStop }, seen.Select(Reflect.MessageOf));
 			Assert.Equal("2027/02/10", ((Label)Reflect.Get(karte, "ekarteConsultDateLabel")).Text);
 		}
 
@@ -163,8 +134,8 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void ViewerStartsNothingWithoutItsProgram()
 		{
-			FormConsultHistory karte = OpenPetKarte();
-			Assert.Empty(PressSeen(karte, "ekarteViewerButton"));
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			Assert.Empty(Reflect.PressSeen(karte, "ekarteViewerButton"));
 			Assert.Equal(Cursors.Default, karte.Cursor);
 		}
 
@@ -178,8 +149,8 @@ namespace EvviZo.Tests.Jobs
 		[InlineData("btnAairy")]
 		public void KarteButtonsAskForTheLicence(string control)
 		{
-			FormConsultHistory karte = OpenPetKarte();
-			List<Form> seen = PressSeen(karte, control);
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			List<Form> seen = Reflect.PressSeen(karte, control);
 
 			Assert.Equal(new[] { "MessageBoxForm" }, seen.Select(f => f.GetType().Name));
 		}
@@ -188,14 +159,14 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void WardReloadStopsAtTheHospitalizations()
 		{
-			FormConsultHistory karte = OpenPetKarte();
-			Assert.Equal(new[] { WacStop }, PressSeen(karte, "btnReloadByoto").Select(MessageOf));
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			Assert.Equal(new[] { Reflect.WacStop }, Reflect.PressSeen(karte, "btnReloadByoto").Select(Reflect.MessageOf));
 		}
 
 		[Fact]
 		public void LastDayClearEmptiesTheLastDayCheck()
 		{
-			FormConsultHistory karte = OpenPetKarte();
+			FormConsultHistory karte = Reflect.OpenPetKarte();
 			((TextBox)Reflect.Get(karte, "FromLastDays")).Text = "3";
 			((TextBox)Reflect.Get(karte, "LastTreatmentType")).Text = "注射";
 			Reflect.Press(Reflect.Get(karte, "BLastDayCheckClear"));
@@ -208,7 +179,7 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void KeywordEnterOpensTheFilter()
 		{
-			FormConsultHistory karte = OpenPetKarte();
+			FormConsultHistory karte = Reflect.OpenPetKarte();
 			TextBox keyword = (TextBox)Reflect.Get(karte, "txt_FilterKeyword");
 			using (ModalCloser closer = new ModalCloser())
 			{
@@ -221,29 +192,11 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void DiseaseNameSearchOpensTheDiagnosisList()
 		{
-			FormConsultHistory karte = OpenPetKarte();
-			List<Form> seen = PressSeen(karte, "SickNameHiSearch");
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			List<Form> seen = Reflect.PressSeen(karte, "SickNameHiSearch");
 
 			Assert.Equal(new[] { "DialogDiagnosisList" }, seen.Select(f => f.GetType().Name));
 			Assert.Equal("", ((TextBox)Reflect.Get(karte, "SickNameHi")).Text);
-		}
-
-		// Shows the dialog as its karte button does, works it once it is up, and closes it.
-		private static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen)
-		{
-			List<Form> forms = null;
-			dialog.Shown += (s, e) => work();
-			List<Exception> stops = Reflect.Stops(() =>
-			{
-				using (ModalCloser closer = new ModalCloser())
-				{
-					dialog.ShowDialog();
-					forms = closer.Seen;
-				}
-			});
-			seen = forms;
-			dialog.Dispose();
-			return stops;
 		}
 	}
 }

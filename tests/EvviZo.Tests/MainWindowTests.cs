@@ -111,6 +111,52 @@ namespace EvviZo.Tests.Jobs
 			Call(main, "ChangeChildForm");
 			return main;
 		}
+
+		public const string WacStop = "The type initializer for 'App.Settings.AppConfig' threw an exception.";
+
+		// The karte as the program opens it for pet 7, showing a day.
+		public static FormConsultHistory OpenPetKarte()
+		{
+			FormConsultHistory karte = ShowScreen(Mode("MODE_CONSULTHISTORY")).childFormConsultHistory;
+			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
+			Set(pet, "w", 7);
+			Set(karte, "mta", pet);
+			((Label)Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";
+			return karte;
+		}
+
+		// Presses the control as the user does; returns the modal forms it opened.
+		public static List<Form> PressSeen(object form, string control)
+		{
+			using (ModalCloser closer = new ModalCloser())
+			{
+				Press(Get(form, control));
+				return closer.Seen;
+			}
+		}
+
+		public static string MessageOf(Form box)
+		{
+			return Convert.ToString(Get(box, "msgbox_text"));
+		}
+
+		// Shows the dialog as its karte button does, works it once it is up, and closes it.
+		public static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen)
+		{
+			List<Form> forms = null;
+			dialog.Shown += (s, e) => work();
+			List<Exception> stops = Stops(() =>
+			{
+				using (ModalCloser closer = new ModalCloser())
+				{
+					dialog.ShowDialog();
+					forms = closer.Seen;
+				}
+			});
+			seen = forms;
+			dialog.Dispose();
+			return stops;
+		}
 	}
 
 	// The main window switches its screens through ChangeChildForm, the screens' Home/Return
