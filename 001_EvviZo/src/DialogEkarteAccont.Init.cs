@@ -290,13 +290,14 @@ namespace EvviZo
 			//
 			// pnl_contentslist
 			//
+			this.pnl_contentslist.Controls.Add(this.c1fg_contents);
 			this.pnl_contentslist.Location = new System.Drawing.Point(12, 206);
 			this.pnl_contentslist.Name = "pnl_contentslist";
-			this.pnl_contentslist.Size = new System.Drawing.Size(200, 120);
+			this.pnl_contentslist.Size = new System.Drawing.Size(400, 200);
 			//
 			// c1fg_contents
 			//
-			this.c1fg_contents.Location = new System.Drawing.Point(218, 206);
+			this.c1fg_contents.Dock = System.Windows.Forms.DockStyle.Fill;
 			this.c1fg_contents.Name = "c1fg_contents";
 			this.c1fg_contents.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_contents.TabIndex = 20;
@@ -347,13 +348,15 @@ namespace EvviZo
 			//
 			// pnl_set_contents
 			//
-			this.pnl_set_contents.Location = new System.Drawing.Point(12, 538);
+			this.pnl_set_contents.Controls.Add(this.c1fg_specset);
+			this.pnl_set_contents.Location = new System.Drawing.Point(12, 206);
 			this.pnl_set_contents.Name = "pnl_set_contents";
-			this.pnl_set_contents.Size = new System.Drawing.Size(200, 120);
+			this.pnl_set_contents.Size = new System.Drawing.Size(400, 200);
+			this.pnl_set_contents.Visible = false;
 			//
 			// c1fg_specset
 			//
-			this.c1fg_specset.Location = new System.Drawing.Point(218, 538);
+			this.c1fg_specset.Dock = System.Windows.Forms.DockStyle.Fill;
 			this.c1fg_specset.Name = "c1fg_specset";
 			this.c1fg_specset.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_specset.TabIndex = 28;
@@ -965,7 +968,6 @@ namespace EvviZo
 			this.Controls.Add(this.Label57);
 			this.Controls.Add(this.pnl_discount);
 			this.Controls.Add(this.Panel4);
-			this.Controls.Add(this.c1fg_specset);
 			this.Controls.Add(this.pnl_set_contents);
 			this.Controls.Add(this.rbtn_disp_normal);
 			this.Controls.Add(this.rbtn_disp_supplement);
@@ -973,7 +975,6 @@ namespace EvviZo
 			this.Controls.Add(this.btn_ryokin_disp_type);
 			this.Controls.Add(this.lbl_ryokin_disp_type);
 			this.Controls.Add(this.pnl_contents_disptype);
-			this.Controls.Add(this.c1fg_contents);
 			this.Controls.Add(this.pnl_contentslist);
 			this.Controls.Add(this.btn_setspec);
 			this.Controls.Add(this.btn_do_lastspec);
@@ -1019,190 +1020,6 @@ namespace EvviZo
 			this.pnl_DEBUG_ins.ResumeLayout(false);
 			this.pnl_p2_ins_setting_inpatient_count.ResumeLayout(false);
 			this.ResumeLayout(false);
-		}
-
-		private void tbx_search_Enter(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_search_KeyDown(object sender, KeyEventArgs e)
-		{
-		}
-
-		private void tbx_search_TextChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_do_last_diag2_pf_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_set_today2_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_set_yesterday2_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_diagnosis2_pf_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_onsetdate2_calender_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_do_last_diag1_pf_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_set_today1_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_set_yesterday1_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_diagnosis1_pf_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_onsetdate1_calender_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_copy_spec_detail_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void frm_item_FormClosed(object sender, FormClosedEventArgs e)
-		{
-		}
-
-		private void btn_paste_spec_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_do_lastspec_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_setspec_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void c1fg_contents_MouseDoubleClick(object sender, MouseEventArgs e)
-		{
-		}
-
-		private void c1fg_contents_KeyDown(object sender, KeyEventArgs e)
-		{
-		}
-
-		private void c1fg_contents_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
-		{
-		}
-
-		private void c1fg_contents_MouseEnterCell(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
-		{
-		}
-
-		private void rbtn_disp_both_CheckedChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void rbtn_disp_supplement_CheckedChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void rbtn_disp_normal_CheckedChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void c1fg_specset_DoubleClick(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_discount_by_spec_KeyPress(object sender, KeyPressEventArgs e)
-		{
-		}
-
-		private void tbx_discount_by_spec_TextChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_discount_by_spec_MouseDown(object sender, MouseEventArgs e)
-		{
-		}
-
-		private void tbx_discount_by_spec_Leave(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_discount_by_spec_Enter(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_change_discount_by_spec_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_diagnosis_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_diagnosis2_anicom_ipet_TextChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_diagnosis2_anicom_ipet_Leave(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_diagnosis2_anicom_ipet_Enter(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_diagnosis1_anicom_ipet_TextChanged(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_diagnosis1_anicom_ipet_Leave(object sender, EventArgs e)
-		{
-		}
-
-		private void tbx_diagnosis1_anicom_ipet_Enter(object sender, EventArgs e)
-		{
-		}
-
-		private void c1fg_spec_detail_DoubleClick(object sender, EventArgs e)
-		{
-		}
-
-		private void c1fg_spec_detail_AfterEdit(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
-		{
-		}
-
-		private void c1fg_spec_detail_KeyDownEdit(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
-		{
-		}
-
-		private void c1fg_spec_detail_MouseDown(object sender, MouseEventArgs e)
-		{
-		}
-
-		private void btn_del_select_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_del_all_Click(object sender, EventArgs e)
-		{
-		}
-
-		private void btn_do_last_diag_anicom_ipet_Click(object sender, EventArgs e)
-		{
 		}
 	}
 }

@@ -18,10 +18,10 @@ namespace EvviZo
 			throw new NotSupportedException("DialogEkarteAccont.load_set_spec");
 		}
 
-		// .cs:1907,2055
+		// .cs:1907,2055 (Load, the fee display type chosen) and the display type's radios: the fees picked shown again.
 		private void DisplatContents()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.DisplatContents");
+			this.output_element_by_selectget(this.ohRowsDisplatTax);
 		}
 
 		// .cs:1912
@@ -66,10 +66,20 @@ namespace EvviZo
 			throw new NotSupportedException("DialogEkarteAccont.can_save_spec");
 		}
 
-		// .cs:2088,2159
+		// .cs:2088,2159 (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
+		// order (as FormAccount's fee list shows them).
 		private void output_element_by_selectget(DataRow[] rows)
 		{
-			throw new NotSupportedException("DialogEkarteAccont.output_element_by_selectget");
+			C1.Win.C1FlexGrid.C1FlexGrid grid = this.c1fg_contents;
+			grid.Rows.Count = grid.Rows.Fixed;
+			if (rows == null)
+			{
+				return;
+			}
+			foreach (DataRow row in rows)
+			{
+				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed);
+			}
 		}
 
 		// .cs:2246

@@ -246,6 +246,44 @@ namespace EvviZo
 			_tbx_discount.Text = Conversions.ToString(ktn ? ksp : kso);
 		}
 
+		// 明細書ごとの値引の方法: この明細書 (kuf) の値引を金額と率 (discount_type が "%") で切り替える; 会計の値引 (ktn) は
+		// そのまま
+		private void btn_change_discount_by_spec_Click(object sender, EventArgs e)
+		{
+			kuf.discount_type = kuf.discount_type == "%" ? "" : "%";
+			if (kuf.discount_type == "%")
+			{
+				kuf.discount = Math.Min(kuf.discount, 100m);
+			}
+			ShowDiscountBySpec();
+		}
+
+		// 明細書ごとの値引の入力: 率は 0〜100、金額は正の数 (DiscountTextBox_Validating と同じ); 数でなければ知らせて元の値に戻す
+		private void DiscountBySpecTextBox_Validating(object sender, System.ComponentModel.CancelEventArgs e)
+		{
+			string text = _tbx_discount_by_spec.Text.Replace("%", "");
+			if (text == "")
+			{
+				kuf.discount = 0m;
+			}
+			else if (wos(text))
+			{
+				int discount = Math.Abs(kyd(text));
+				kuf.discount = kuf.discount_type == "%" ? Math.Min(discount, 100) : discount;
+			}
+			else
+			{
+				MessageBox.Show(_tbx_discount_by_spec.Text + (string)global::g.kk.aboo(), (string)global::g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+			}
+			ShowDiscountBySpec();
+		}
+
+		// 明細書ごとの値引の欄: 値引 (率なら % つき)
+		private void ShowDiscountBySpec()
+		{
+			_tbx_discount_by_spec.Text = Conversions.ToString(kuf.discount) + kuf.discount_type;
+		}
+
 		// 保険の 1 ページ目と 2 ページ目
 		private void btn_next_prev_Click(object sender, EventArgs e)
 		{

@@ -3987,7 +3987,7 @@ namespace EvviZo
 			this._btn_change_discount_by_spec.TabIndex = 348;
 			this._btn_change_discount_by_spec.Text = "明細書ごとの値引";
 			this._btn_change_discount_by_spec.UseVisualStyleBackColor = true;
-			this._btn_change_discount_by_spec.Click += new System.EventHandler(this.btn_change_discountmethod_Click);
+			this._btn_change_discount_by_spec.Click += new System.EventHandler(this.btn_change_discount_by_spec_Click);
 			this.Controls.Add(this._btn_change_discount_by_spec);
 			//
 			// tbx_discount_by_spec
@@ -3996,6 +3996,8 @@ namespace EvviZo
 			this._tbx_discount_by_spec.Name = "tbx_discount_by_spec";
 			this._tbx_discount_by_spec.Size = new Size(120, 22);
 			this._tbx_discount_by_spec.TabIndex = 349;
+			this._tbx_discount_by_spec.Enter += new System.EventHandler(this.TextBox_SelectAll);
+			this._tbx_discount_by_spec.Validating += new System.ComponentModel.CancelEventHandler(this.DiscountBySpecTextBox_Validating);
 			this.Controls.Add(this._tbx_discount_by_spec);
 			//
 			// pnl_discount

@@ -495,6 +495,7 @@ namespace EvviZo
 			_tbx_inpatient_count.Text = Conversions.ToString(kuf.inpatient_count);
 			_tbx_op_count.Text = Conversions.ToString(kuf.op_count);
 			_cbx_ins.Checked = kuf.is_use;
+			ShowDiscountBySpec();
 			wnp();
 			wnq();
 		}

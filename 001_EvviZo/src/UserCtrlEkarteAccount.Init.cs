@@ -714,13 +714,14 @@ namespace EvviZo
 			//
 			// pnl_contentslist
 			//
-			this.pnl_contentslist.Location = new System.Drawing.Point(200, 1360);
+			this.pnl_contentslist.Controls.Add(this.c1fg_contents);
+			this.pnl_contentslist.Location = new System.Drawing.Point(12, 1486);
 			this.pnl_contentslist.Name = "pnl_contentslist";
-			this.pnl_contentslist.Size = new System.Drawing.Size(200, 120);
+			this.pnl_contentslist.Size = new System.Drawing.Size(400, 200);
 			//
 			// c1fg_contents
 			//
-			this.c1fg_contents.Location = new System.Drawing.Point(12, 1486);
+			this.c1fg_contents.Dock = System.Windows.Forms.DockStyle.Fill;
 			this.c1fg_contents.Name = "c1fg_contents";
 			this.c1fg_contents.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_contents.TabIndex = 84;
@@ -771,13 +772,15 @@ namespace EvviZo
 			//
 			// pnl_set_contents
 			//
-			this.pnl_set_contents.Location = new System.Drawing.Point(484, 1692);
+			this.pnl_set_contents.Controls.Add(this.c1fg_specset);
+			this.pnl_set_contents.Location = new System.Drawing.Point(12, 1486);
 			this.pnl_set_contents.Name = "pnl_set_contents";
-			this.pnl_set_contents.Size = new System.Drawing.Size(200, 120);
+			this.pnl_set_contents.Size = new System.Drawing.Size(400, 200);
+			this.pnl_set_contents.Visible = false;
 			//
 			// c1fg_specset
 			//
-			this.c1fg_specset.Location = new System.Drawing.Point(12, 1818);
+			this.c1fg_specset.Dock = System.Windows.Forms.DockStyle.Fill;
 			this.c1fg_specset.Name = "c1fg_specset";
 			this.c1fg_specset.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_specset.TabIndex = 92;
@@ -823,7 +826,6 @@ namespace EvviZo
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.Label3);
 			this.Controls.Add(this.btn_dummy_spec_detail);
-			this.Controls.Add(this.c1fg_specset);
 			this.Controls.Add(this.pnl_set_contents);
 			this.Controls.Add(this.rbtn_disp_normal);
 			this.Controls.Add(this.rbtn_disp_supplement);
@@ -831,7 +833,6 @@ namespace EvviZo
 			this.Controls.Add(this.btn_ryokin_disp_type);
 			this.Controls.Add(this.lbl_ryokin_disp_type);
 			this.Controls.Add(this.pnl_contents_disptype);
-			this.Controls.Add(this.c1fg_contents);
 			this.Controls.Add(this.pnl_contentslist);
 			this.Controls.Add(this.btn_setspec);
 			this.Controls.Add(this.btn_do_lastspec);
@@ -928,182 +929,6 @@ namespace EvviZo
 			this.pnl_set_contents.ResumeLayout(false);
 			this.pnl_cap_spec_list.ResumeLayout(false);
 			this.ResumeLayout(false);
-		}
-
-		private void vZ(object sender, EventArgs e)
-		{
-		}
-
-		private void xu(object sender, EventArgs e)
-		{
-		}
-
-		private void qh(object sender, EventArgs e)
-		{
-		}
-
-		private void c9(object sender, EventArgs e)
-		{
-		}
-
-		private void cw(object sender, EventArgs e)
-		{
-		}
-
-		private void x4(object sender, EventArgs e)
-		{
-		}
-
-		private void xP(object sender, EventArgs e)
-		{
-		}
-
-		private void e(object sender, MouseEventArgs e)
-		{
-		}
-
-		private void ce(object sender, EventArgs e)
-		{
-		}
-
-		private void b(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
-		{
-		}
-
-		private void sge(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
-		{
-		}
-
-		private void c7(object sender, EventArgs e)
-		{
-		}
-
-		private void xI(object sender, EventArgs e)
-		{
-		}
-
-		private void r(object sender, KeyEventArgs e)
-		{
-		}
-
-		private void xZ(object sender, EventArgs e)
-		{
-		}
-
-		private void xf(object sender, EventArgs e)
-		{
-		}
-
-		private void xk(object sender, EventArgs e)
-		{
-		}
-
-		private void xY(object sender, EventArgs e)
-		{
-		}
-
-		private void g(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
-		{
-		}
-
-		private void __n7902699be42c8a8e46fbbb45(object sender, MouseEventArgs e)
-		{
-		}
-
-		private void H(object sender, KeyEventArgs e)
-		{
-		}
-
-		private void w(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
-		{
-		}
-
-		private void xp(object sender, EventArgs e)
-		{
-		}
-
-		private void xo(object sender, EventArgs e)
-		{
-		}
-
-		private void x5(object sender, EventArgs e)
-		{
-		}
-
-		private void xn(object sender, EventArgs e)
-		{
-		}
-
-		private void c8(object sender, EventArgs e)
-		{
-		}
-
-		private void cb(object sender, EventArgs e)
-		{
-		}
-
-		private void h(object sender, MouseEventArgs e)
-		{
-		}
-
-		private void cF(object sender, EventArgs e)
-		{
-		}
-
-		private void cg(object sender, EventArgs e)
-		{
-		}
-
-		private void cQ(object sender, EventArgs e)
-		{
-		}
-
-		private void xl(object sender, EventArgs e)
-		{
-		}
-
-		private void xC(object sender, EventArgs e)
-		{
-		}
-
-		private void cq(object sender, EventArgs e)
-		{
-		}
-
-		private void cz(object sender, EventArgs e)
-		{
-		}
-
-		private void cK(object sender, EventArgs e)
-		{
-		}
-
-		private void cH(object sender, EventArgs e)
-		{
-		}
-
-		private void cG(object sender, EventArgs e)
-		{
-		}
-
-		private void cr(object sender, EventArgs e)
-		{
-		}
-
-		private void xm(object sender, EventArgs e)
-		{
-		}
-
-		private void cc(object sender, EventArgs e)
-		{
-		}
-
-		private void cx(object sender, EventArgs e)
-		{
-		}
-
-		private void xi(object sender, EventArgs e)
-		{
 		}
 	}
 }

@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -12,10 +13,10 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:2054
+		// .cs:2054 (the constructor's designer call)
 		private void xkz()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xkz");
+			InitializeComponent();
 		}
 
 		// .cs:2076
@@ -48,16 +49,26 @@ namespace EvviZo
 			throw new NotSupportedException("UserCtrlEkarteAccount.xlc");
 		}
 
-		// .cs:2086,2230
+		// .cs:2086,2230 (LoadData, the fee display type chosen) and the display type's radios: the fees picked shown again.
 		private void Z()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.Z");
+			this.a(this._pickedRows);
 		}
 
-		// .cs:2292,2404 (the picked rows)
+		// .cs:2292,2404 (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
+		// order (as FormAccount's fee list shows them).
 		private void a(DataRow[] rows)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+			C1.Win.C1FlexGrid.C1FlexGrid grid = this.c1fg_contents;
+			grid.Rows.Count = grid.Rows.Fixed;
+			if (rows == null)
+			{
+				return;
+			}
+			foreach (DataRow row in rows)
+			{
+				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed);
+			}
 		}
 
 		// .cs:1292 (KeyDownEdit)
@@ -66,16 +77,16 @@ namespace EvviZo
 			throw new NotSupportedException("UserCtrlEkarteAccount.a");
 		}
 
-		// .cs:2246 (FormClosed)
+		// .cs:2246 (the category's item drop-down closed): the fees of the item chosen (-1: closed without a choice).
 		private void a(object sender, FormClosedEventArgs e)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+			this.SelectRyokinBySort(this._selectedCategory, Conversions.ToInteger(this.frm_item.ret));
 		}
 
-		// .cs:2777
+		// .cs:2777 (btn_del_all, once confirmed): every detail gone.
 		private void hT()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.hT");
+			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
 		}
 
 		// .cs:3216 (tool tip Popup)

@@ -1,4 +1,5 @@
 using System;
+using System.ComponentModel;
 using System.Data;
 using System.Linq;
 using System.Windows.Forms;
@@ -188,14 +189,29 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("皮膚炎", ((TextBox)Reflect.Get(screen, "_tbx_diagnosis1_pf")).Text);
 		}
 
-		// 値引 by spec: the discount is entered as a rate instead of an amount, and back.
+		// 明細書ごとの値引: its box takes the sheet's own discount and its button switches that discount from an amount to a
+		// rate (at most 100%); the account's discount method stays. A discount that is no number is told, and the sheet's
+		// discount stays.
 		[Fact]
-		public void DiscountBySpecSwitchesItsMethod()
+		public void DiscountBySpecIsTheSheetsOwn()
 		{
 			FormAccount screen = Open().childFormAccount;
-			bool before = (bool)Reflect.Get(screen, "ktn");
+			bool accountMethod = (bool)Reflect.Get(screen, "ktn");
+			TextBox box = (TextBox)Reflect.Get(screen, "_tbx_discount_by_spec");
+			box.Text = "300";
+			Reflect.Call(box, "OnValidating", new CancelEventArgs());
+			Assert.Equal(300m, Reflect.Get(Reflect.Get(screen, "kuf"), "discount"));
 			Press(screen, "_btn_change_discount_by_spec");
-			Assert.NotEqual(before, Reflect.Get(screen, "ktn"));
+			Assert.Equal("100%", box.Text);
+			using (ModalCloser closer = new ModalCloser())
+			{
+				box.Text = "1割";
+				Reflect.Call(box, "OnValidating", new CancelEventArgs());
+				Assert.Equal("MessageBoxForm", Assert.Single(closer.Seen).GetType().Name);
+			}
+			Assert.Equal("100%", box.Text);
+			Assert.Equal("%", Reflect.Get(Reflect.Get(screen, "kuf"), "discount_type"));
+			Assert.Equal(accountMethod, Reflect.Get(screen, "ktn"));
 		}
 
 		// The multi account's card company: the pets' amounts are counted again, as by its payment options.

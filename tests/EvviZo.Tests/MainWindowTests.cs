@@ -140,14 +140,15 @@ namespace EvviZo.Tests.Jobs
 			return Convert.ToString(Get(box, "msgbox_text"));
 		}
 
-		// Shows the dialog as its karte button does, works it once it is up, and closes it.
-		public static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen)
+		// Shows the dialog as its karte button does, works it once it is up, and closes it (onSeen answers the
+		// dialogs it opens).
+		public static List<Exception> ShowDialogWorked(Form dialog, Action work, out List<Form> seen, Action<Form> onSeen = null)
 		{
 			List<Form> forms = null;
 			dialog.Shown += (s, e) => work();
 			List<Exception> stops = Stops(() =>
 			{
-				using (ModalCloser closer = new ModalCloser())
+				using (ModalCloser closer = new ModalCloser { OnSeen = onSeen })
 				{
 					dialog.ShowDialog();
 					forms = closer.Seen;
