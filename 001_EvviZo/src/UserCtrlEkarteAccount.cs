@@ -2662,7 +2662,6 @@ namespace EvviZo
 
         private void btn_onsetdate2_calender_Click(object sender, EventArgs e)
         {
-            ShowCalendar(tbx_onsetdate2_pf);
         }
         /// <summary>
         /// Opens a calendar below the text box. Text that does not parse as a date starts the
