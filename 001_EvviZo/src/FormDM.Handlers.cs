@@ -4,7 +4,6 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Drawing;
 using System.IO;
-using System.Linq;
 using System.Text;
 using System.Windows.Forms;
 using C1.C1Excel;
@@ -27,30 +26,30 @@ namespace EvviZo
 
 			// DM の選択: a new search of the DM, or the targets of its last search (the lists registered as DM 1-5,
 			// the list picked up or imported).
-			JoinNew(_btn_dm_normal_new, DmType.Normal);
-			JoinNew(_btn_dm_fila_new, DmType.Filaria);
-			JoinNew(_btn_dm_vac_new, DmType.Vaccine);
-			JoinNew(_btn_dm_nomi_new, DmType.Nomi);
-			JoinNew(_btn_dm_kyoken_new, DmType.Kyoken);
-			JoinNew(_btn_dm_ky_issue_new, DmType.KyokenIssueList);
-			JoinNew(_btn_dm_kind_new, DmType.PetKind);
-			JoinNew(_btn_dm_unpaid, DmType.Unpaid);
-			JoinNew(_btn_list_cust_no_new, DmType.ListCustNo);
-			JoinNew(_btn_list_kana_new, DmType.ListKana);
-			JoinSearched(_btn_dm_normal_searched, DmType.Normal);
-			JoinSearched(_btn_dm_fila_searched, DmType.Filaria);
-			JoinSearched(_btn_dm_vac_searched, DmType.Vaccine);
-			JoinSearched(_btn_dm_nomi_searched, DmType.Nomi);
-			JoinSearched(_btn_dm_kyoken_searched, DmType.Kyoken);
-			JoinSearched(_btn_dm_ky_issue_searched, DmType.KyokenIssueList);
-			JoinSearched(_btn_dm_kind_searched, DmType.PetKind);
-			JoinSearched(_btn_list_cust_no_searched, DmType.ListCustNo);
-			JoinSearched(_btn_list_kana_searched, DmType.ListKana);
-			JoinSearched(_btn_dm_user1, DmType.User1);
-			JoinSearched(_btn_dm_user2, DmType.User2);
-			JoinSearched(_btn_dm_user3, DmType.User3);
-			JoinSearched(_btn_dm_user4, DmType.User4);
-			JoinSearched(_btn_dm_user5, DmType.User5);
+			JoinNew(_btn_dm_normal_new, DmType.Normal, _Label6);
+			JoinNew(_btn_dm_fila_new, DmType.Filaria, _Label1);
+			JoinNew(_btn_dm_vac_new, DmType.Vaccine, _Label2);
+			JoinNew(_btn_dm_nomi_new, DmType.Nomi, _Label3);
+			JoinNew(_btn_dm_kyoken_new, DmType.Kyoken, _Label7);
+			JoinNew(_btn_dm_ky_issue_new, DmType.KyokenIssueList, _Label4);
+			JoinNew(_btn_dm_kind_new, DmType.PetKind, _Label5);
+			JoinNew(_btn_dm_unpaid, DmType.Unpaid, null);
+			JoinNew(_btn_list_cust_no_new, DmType.ListCustNo, _Label36);
+			JoinNew(_btn_list_kana_new, DmType.ListKana, _Label38);
+			JoinSearched(_btn_dm_normal_searched, DmType.Normal, _Label6);
+			JoinSearched(_btn_dm_fila_searched, DmType.Filaria, _Label1);
+			JoinSearched(_btn_dm_vac_searched, DmType.Vaccine, _Label2);
+			JoinSearched(_btn_dm_nomi_searched, DmType.Nomi, _Label3);
+			JoinSearched(_btn_dm_kyoken_searched, DmType.Kyoken, _Label7);
+			JoinSearched(_btn_dm_ky_issue_searched, DmType.KyokenIssueList, _Label4);
+			JoinSearched(_btn_dm_kind_searched, DmType.PetKind, _Label5);
+			JoinSearched(_btn_list_cust_no_searched, DmType.ListCustNo, _Label36);
+			JoinSearched(_btn_list_kana_searched, DmType.ListKana, _Label38);
+			JoinSearched(_btn_dm_user1, DmType.User1, _lbl_dm_user1);
+			JoinSearched(_btn_dm_user2, DmType.User2, _lbl_dm_user2);
+			JoinSearched(_btn_dm_user3, DmType.User3, _lbl_dm_user3);
+			JoinSearched(_btn_dm_user4, DmType.User4, _lbl_dm_user4);
+			JoinSearched(_btn_dm_user5, DmType.User5, _lbl_dm_user5);
 			_btn_pickup.Click += btn_pickup_Click;
 			_btn_fileimport.Click += btn_fileimport_Click;
 			_btn_fileimport_load_items.Click += btn_fileimport_load_items_Click;
@@ -167,21 +166,21 @@ namespace EvviZo
 			_btn_printsetting_load_commentfile.Click += btn_printsetting_load_commentfile_Click;
 		}
 
-		private void JoinNew(Button button, DmType type)
+		private void JoinNew(Button button, DmType type, Label heading)
 		{
-			button.Click += (s, e) => ShowSearchSetting(type, DmName(button));
+			button.Click += (s, e) => ShowSearchSetting(type, DmName(button, heading));
 		}
 
-		private void JoinSearched(Button button, DmType type)
+		private void JoinSearched(Button button, DmType type, Label heading)
 		{
-			button.Click += (s, e) => ShowSearched(type, DmName(button));
+			button.Click += (s, e) => ShowSearched(type, DmName(button, heading));
 		}
 
-		// The DM's name: the heading label of the button's panel, else the button's own caption.
-		private static string DmName(Button button)
+		// The DM's name: the heading of the button's panel (for DM 1-5 the name of the list registered, which Activated
+		// shows there), else the button's own caption.
+		private static string DmName(Button button, Label heading)
 		{
-			Label heading = button.Parent == null ? null : button.Parent.Controls.OfType<Label>().FirstOrDefault();
-			return heading != null ? heading.Text : button.Text;
+			return heading != null && heading.Text != "" ? heading.Text : button.Text;
 		}
 
 		private void JoinDate(TextBox box, EventHandler enter, EventHandler leave)

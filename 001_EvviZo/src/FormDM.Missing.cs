@@ -294,14 +294,19 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.d");
 		}
 
-		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): the DM's report under its title, printed with the printer
-		// and paper the dialog chose (PrintReport, .8.Designer.cs), which reads its setting key from w.ac first. The text of
-		// each DM type (WriteDmText) has writers no piece holds (the placeholders above), so the report carries its title.
+		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): the DM's report under its title, one page a target: the
+		// DM's text (the comment when 文面 is checked) and its detail written for the targets of its type (WriteDmText,
+		// WriteDmDetail, .8.Designer.cs), then printed with the printer and paper the dialog chose (PrintReport).
 		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
 		{
 			Cursor = Cursors.WaitCursor;
 			C1.C1Report.C1Report report = new C1.C1Report.C1Report();
 			report.ReportName = GetReportTitle();
+			DataTable targets = our.Copy();
+			string text = _cbx_printsetting_is_comment.Checked ? _tbx_printsetting_comment.Text : "";
+			WriteDmText(text, targets);
+			WriteDmDetail(text, targets);
+			report.DataSource.Recordset = targets;
 			PrintReport(setting, report, 0, 0);
 		}
 	}

@@ -51,6 +51,24 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}
 
+		// Each DM's title is the heading of its button's panel: 狂犬病交付一覧's new search, カナ別リスト's last result
+		// (whose saved lists are read from w.ac's table), a user DM under the name of its list registered.
+		[Fact]
+		public void TitleIsTheHeadingOfTheButtonsPanel()
+		{
+			FormDM dm = Open();
+			Label title = Field<Label>(dm, "_lbl_dm_title");
+			Reflect.Press(Field<Button>(dm, "_btn_dm_ky_issue_new"));
+			Assert.Equal("狂犬病交付一覧", title.Text);
+
+			Assert.ThrowsAny<Exception>(() => Reflect.Press(Field<Button>(dm, "_btn_list_kana_searched")));
+			Assert.Equal("カナ別リスト", title.Text);
+
+			Field<Label>(dm, "_lbl_dm_user2").Text = "春の健診";
+			Assert.ThrowsAny<Exception>(() => Reflect.Press(Field<Button>(dm, "_btn_dm_user2")));
+			Assert.Equal("春の健診", title.Text);
+		}
+
 		// The period of a search ends a month after its first day; the pet states keep 全て in step.
 		[Fact]
 		public void PeriodAndPetStatesFollowTheirButtons()
@@ -97,8 +115,8 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(1, Field<C1FlexGrid>(dm, "_c1fg_searchlist").Rows.Count);
 		}
 
-		// Print: the DM print setting opens and stops at its saved printer, read under a key from w.ac; its 印刷 then hands
-		// the DM's report to the print, whose setting key is in w.ac too.
+		// Print: the DM print setting opens and stops at its saved printer, read under a key from w.ac; its 印刷 then builds
+		// the DM's report, writing the DM's text for the targets of its type first.
 		[Fact]
 		public void PrintSettingsPrintReachesThePrint()
 		{
@@ -121,8 +139,7 @@ namespace EvviZo.Tests.Jobs
 				Assert.IsType<DialogPrintSettingDm>(Assert.Single(closer.Seen));
 				Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			}
-			Assert.IsType<TypeInitializationException>(print);
-			Assert.Contains("FormDM.PrintReport", print.StackTrace);
+			Assert.Contains("FormDM.WriteDmText", print.StackTrace);
 		}
 	}
 }
