@@ -104,14 +104,16 @@ namespace EvviZo
 			FillGrid(c1fg_hosp, table, m_oHostedButtonControlListHospList, (string)global::g.kk.agmw(), btn_hosp_action_Click);
 		}
 
-		// One grid row for each table row, one named column for each table column; where the table has the
-		// row's id, a last column holds the row's button (Tag = the id) that opens the row's actions.
+		// Two grid rows (a main row and its second row, under two heading rows) for each table row, as the lists' own
+		// code reads them by pairs; one named column for each table column; where the table has the row's id, a last
+		// column holds the row's button (Tag = the id) on its main row, that opens the row's actions.
 		private static void FillGrid(C1.Win.C1FlexGrid.C1FlexGrid grid, DataTable table, System.Collections.ArrayList hosted, string idColumn, EventHandler action)
 		{
 			foreach (HostedButtonControl el in hosted) {
 				el.DisposeButton();
 			}
 			hosted.Clear();
+			grid.Rows.Fixed = 2;
 			if (table == null) {
 				grid.Rows.Count = grid.Rows.Fixed;
 				return;
@@ -123,29 +125,29 @@ namespace EvviZo
 			}
 			// The rows' buttons stand in the column the list's edit mode finds them by.
 			grid.Cols[grid.Cols.Count - 1].Name = (string)global::g.kk.agnk();
-			grid.Rows.Count = grid.Rows.Fixed + table.Rows.Count;
+			grid.Rows.Count = grid.Rows.Fixed + 2 * table.Rows.Count;
 			for (int r = 0; r < table.Rows.Count; r++) {
 				for (int c = 0; c < table.Columns.Count; c++) {
-					grid[grid.Rows.Fixed + r, grid.Cols.Fixed + c] = table.Rows[r][c];
+					grid[grid.Rows.Fixed + 2 * r, grid.Cols.Fixed + c] = table.Rows[r][c];
 				}
 				if (buttons) {
 					System.Windows.Forms.Button btn = new System.Windows.Forms.Button();
 					btn.Text = "▼";
 					btn.Tag = table.Rows[r][idColumn];
 					btn.Click += action;
-					hosted.Add(new HostedButtonControl(grid, btn, grid.Rows.Fixed + r, grid.Cols.Count - 1));
+					hosted.Add(new HostedButtonControl(grid, btn, grid.Rows.Fixed + 2 * r, grid.Cols.Count - 1));
 				}
 			}
 		}
 
-		// The row after the last visitor holds the reception-plus button.
+		// The two rows after the last visitor hold the reception-plus button.
 		private void AddReceptionPlusRow(C1.Win.C1FlexGrid.C1FlexGrid grid, System.Collections.ArrayList hosted)
 		{
-			grid.Rows.Count = grid.Rows.Count + 1;
+			grid.Rows.Count = grid.Rows.Count + 2;
 			System.Windows.Forms.Button btn = new System.Windows.Forms.Button();
 			btn.Text = "受付＋";
 			btn.Click += btn_reception_plus_Click;
-			hosted.Add(new HostedButtonControl(grid, btn, grid.Rows.Count - 1, grid.Cols.Count - 1));
+			hosted.Add(new HostedButtonControl(grid, btn, grid.Rows.Count - 2, grid.Cols.Count - 1));
 		}
 
 		// A telephone number already among today's visitors (hyphens ignored).
@@ -213,10 +215,12 @@ namespace EvviZo
 			visitorListEparkFinishEditMode();
 		}
 
+		// The row of the visitor whose button was pressed: found by the visitor's id, as a redraw (the end of an edit)
+		// puts new buttons in the list.
 		private static int HostedRow(System.Collections.ArrayList hosted, object button)
 		{
 			foreach (HostedButtonControl el in hosted) {
-				if (ReferenceEquals(el.control, button)) {
+				if (el.control.Tag != null && el.control.Tag.Equals(((System.Windows.Forms.Control)button).Tag)) {
 					return el.row.Index;
 				}
 			}

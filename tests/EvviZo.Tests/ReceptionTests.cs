@@ -171,6 +171,26 @@ namespace EvviZo.Tests.Jobs
 			Assert.False((bool)Reflect.Call(screen, "isRowEditMode"));
 		}
 
+		// 来院種別変更 on a second visitor while the first's row is edited: the first's edit ends (the list is drawn again,
+		// with new buttons) and the second visitor's row is edited.
+		[Fact]
+		public void EditingASecondVisitorEndsTheFirstsEdit()
+		{
+			FormReceptionEpark screen = Screen();
+			DataTable two = OneRow();
+			two.Rows.Add(1);
+			Reflect.Set(screen, "m_vTblVisitorList_All", two);
+			Reflect.Set(screen, "m_vTblVisitorList", two);
+			Reflect.Call(screen, "RedrawVisitorList");
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => { if (f is DialogVisitorActionButton) Reflect.Press(Reflect.Get(f, "btn_edit_visitor_type")); };
+				Reflect.Press(RowButton(screen, "m_oHostedButtonControlListVisitorList", 0));
+				Reflect.Press(RowButton(screen, "m_oHostedButtonControlListVisitorList", 1));
+			}
+			Assert.Equal(1, Reflect.Get(screen, "visitorListEditRowRepresentPetId"));
+		}
+
 		// An ended visitor's 閲覧 opens the e-karte to look only; the e-karte is for registered users, so the
 		// licence refusal is shown.
 		[Fact]
