@@ -177,6 +177,7 @@ namespace EvviZo
             if (tbx_ryokin_no.Text.Trim() == "" || !Information.IsDate(tbx_begindate.Text) || !Information.IsDate(tbx_enddate.Text)
                 || Conversions.ToDate(tbx_begindate.Text) > Conversions.ToDate(tbx_enddate.Text))
             {
+                lbl_date_warn.Text = tbx_ryokin_no.Text.Trim() == "" ? "料金番号を入力してください" : "抽出期間を正しく入力してください";
                 lbl_date_warn.Visible = true;
                 return false;
             }

@@ -117,6 +117,7 @@ namespace EvviZo
         {
             if (!Information.IsDate(tbx_begindate.Text) || !Information.IsDate(tbx_enddate.Text) || Conversions.ToDate(tbx_begindate.Text) > Conversions.ToDate(tbx_enddate.Text))
             {
+                lbl_date_warn.Text = "集計期間を正しく入力してください";
                 lbl_date_warn.Visible = true;
                 return;
             }

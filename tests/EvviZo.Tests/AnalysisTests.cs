@@ -23,6 +23,18 @@ namespace EvviZo.Tests.Jobs
 			Assert.False(((Label)Reflect.Get(screen, "lbl_date_warn")).Visible);
 		}
 
+		// 抽出 with no fee number says what is missing, and picks nothing up.
+		[Fact]
+		public void CustomerListByFeeAsksForTheFeeNumber()
+		{
+			FormBizCustDataByRyokinNo screen = Reflect.ShowScreen(Reflect.Mode("MODE_BIZ_SALES_CUSTPETLIST")).childFormBizCustDataByRyokinNo;
+			Reflect.Call(screen, "FormBizCustDataByRyokinNo_Load", screen, EventArgs.Empty);
+			((TextBox)Reflect.Get(screen, "tbx_ryokin_no")).Text = "";
+
+			Reflect.Click(screen, "btn_pickup_Click");
+			Assert.Equal("料金番号を入力してください", ((Label)Reflect.Get(screen, "lbl_date_warn")).Text);
+		}
+
 		// 集計: each fee item's counts and amounts month by month.
 		[Fact]
 		public void SalesByItemByMonthAggregatesTheSales()
@@ -67,6 +79,20 @@ namespace EvviZo.Tests.Jobs
 			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Reflect.Get(screen, "btn_aggr")));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 			Assert.False(((Label)Reflect.Get(screen, "lbl_date_warn")).Visible);
+			screen.Dispose();
+		}
+
+		// 料金項目別集計's 集計 with the range's end before its start says so, and counts nothing.
+		[Fact]
+		public void FeeItemAggregationNamesAReversedRange()
+		{
+			FormBizRyokinAggr screen = new FormBizRyokinAggr();
+			Reflect.Call(screen, "OnLoad", EventArgs.Empty);
+			((TextBox)Reflect.Get(screen, "tbx_begindate")).Text = "2027/02/01";
+			((TextBox)Reflect.Get(screen, "tbx_enddate")).Text = "2027/01/01";
+
+			Reflect.Press(Reflect.Get(screen, "btn_aggr"));
+			Assert.Equal("集計期間を正しく入力してください", ((Label)Reflect.Get(screen, "lbl_date_warn")).Text);
 			screen.Dispose();
 		}
 
