@@ -267,6 +267,9 @@ namespace EvviZo
 			{
 				// A start step that fails (the settings, the date check, the database) ends the program with its message.
 				MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Information);
+				// Mono leaves the box's window owned by this one; it is disposed here, as the end would otherwise have it
+				// finalized after the display connection has closed, and its release from this window ends the process.
+				Array.ForEach(OwnedForms, box => box.Dispose());
 				ProjectData.EndApp();
 			}
 		}
