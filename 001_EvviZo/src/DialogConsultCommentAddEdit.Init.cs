@@ -183,42 +183,75 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// Enter goes on to the next entry, as in the other entry dialogs.
 		private void tbx_anamnesis_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				SendKeys.Send(MainModule.Common.GetSendKeyText());
+			}
 		}
 
+		// The boxes copy, paste, undo and last do work as buttons on the comment: the selected text
+		// (else all of it) is copied.
 		private void tbx_copy_MouseClick(object sender, MouseEventArgs e)
 		{
+			string text = tbx_comment.SelectionLength > 0 ? tbx_comment.SelectedText : tbx_comment.Text;
+			if (Operators.CompareString(text, "", false) != 0)
+			{
+				Clipboard.SetText(text);
+			}
 		}
 
+		// The button boxes show no caret while the mouse is on them.
 		private void tbx_MouseMove(object sender, MouseEventArgs e)
 		{
+			HideCaret(((TextBox)sender).Handle);
 		}
 
 		private void tbx_MouseUp(object sender, MouseEventArgs e)
 		{
+			HideCaret(((TextBox)sender).Handle);
 		}
 
 		private void tbx_MouseDown(object sender, MouseEventArgs e)
 		{
+			HideCaret(((TextBox)sender).Handle);
 		}
 
+		// The copied text goes into the comment at its caret.
 		private void tbx_paste_MouseClick(object sender, MouseEventArgs e)
 		{
+			if (Clipboard.ContainsText())
+			{
+				tbx_comment.Focus();
+				tbx_comment.SelectedText = Clipboard.GetText();
+			}
 		}
 
 		private void tbx_undo_MouseClick(object sender, MouseEventArgs e)
 		{
+			tbx_comment.Focus();
+			tbx_comment.Undo();
 		}
 
+		// The pet's previous comment (UpdateLastDoButton) goes into the comment at its caret.
 		private void tbx_last_do_MouseClick(object sender, MouseEventArgs e)
 		{
+			if (!tbx_last_do.Enabled || Operators.CompareString(m_last_comment, "", false) == 0)
+			{
+				return;
+			}
+			tbx_comment.Focus();
+			tbx_comment.SelectedText = m_last_comment;
 		}
 
 		private void DialogConsultCommentAddEdit_Load(object sender, EventArgs e)
 		{
 			btn_add.Visible = m_mode == MODE_ADD;
 			btn_edit.Visible = m_mode == MODE_EDIT;
+			UpdateLastDoButton();
 			if (m_mode == MODE_EDIT)
 			{
 				if (co_ds.subject_idx >= 0 && co_ds.subject_idx < cbbx_subject.Items.Count)
@@ -239,6 +272,11 @@ namespace EvviZo
 
 		private void cbbx_subject_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				SendKeys.Send(MainModule.Common.GetSendKeyText());
+			}
 		}
 
 		/// <summary>

@@ -58,7 +58,7 @@ namespace EvviZo
 			//
 			this.lbl_msg.Location = new System.Drawing.Point(512, 12);
 			this.lbl_msg.Name = "lbl_msg";
-			this.lbl_msg.Size = new System.Drawing.Size(100, 20);
+			this.lbl_msg.Size = new System.Drawing.Size(300, 40);
 			//
 			// Label1
 			//
@@ -86,8 +86,11 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The day whose consult is deleted, asked beside the warning icon.
 		private void DialogConsultHistoryDelete_Load(object sender, EventArgs e)
 		{
+			pbx_icon.Image = System.Drawing.SystemIcons.Warning.ToBitmap();
+			lbl_msg.Text = m_consult_date + " の診察履歴を削除します。よろしいですか？";
 		}
 	}
 }

@@ -135,30 +135,79 @@ namespace EvviZo
 
 		private void tbx_consult_date_dest_Leave(object sender, EventArgs e)
 		{
+			// A date is written in the karte's form; what is not a date is told and the text held on
+			// entering comes back.
+			TextBox box = (TextBox)sender;
+			if (Operators.CompareString(box.Text, "", false) == 0)
+			{
+				return;
+			}
+			if (!Information.IsDate(box.Text))
+			{
+				MessageBox.Show("日付を正しく入力してください。(例: " + DateAndTime.Today.ToString(Program.DATE_FORMATx) + ")", "日付変更", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				box.Text = _enter_text;
+				box.Focus();
+				return;
+			}
+			box.Text = Conversions.ToDate(box.Text).ToString(Program.DATE_FORMATx);
 		}
 
 		private void tbx_consult_date_dest_Enter(object sender, EventArgs e)
 		{
+			_enter_text = ((TextBox)sender).Text;
+			((TextBox)sender).SelectAll();
 		}
 
 		private void btn_consult_date_dest_calendar_Click(object sender, EventArgs e)
 		{
+			TextBox tbx = tbx_consult_date_dest;
+			new FormCalendar(btn_consult_date_dest_calendar.PointToScreen(new Point(0, btn_consult_date_dest_calendar.Height)), ref tbx).ShowDialog(this);
 		}
 
 		private void btn_today_Click(object sender, EventArgs e)
 		{
+			tbx_consult_date_dest.Text = DateAndTime.Today.ToString(Program.DATE_FORMATx);
 		}
 
+		// The new day is handed back in new_consult_date; is_changed tells that it differs from the
+		// consult's own day.
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			if (!Information.IsDate(tbx_consult_date_dest.Text))
+			{
+				MessageBox.Show("日付を正しく入力してください。(例: " + DateAndTime.Today.ToString(Program.DATE_FORMATx) + ")", "日付変更", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				tbx_consult_date_dest.Focus();
+				return;
+			}
+			new_consult_date = Conversions.ToDate(tbx_consult_date_dest.Text).ToString(Program.DATE_FORMATx);
+			is_changed = Operators.CompareString(new_consult_date, lbl_consult_date.Text, false) != 0;
+			DialogResult = DialogResult.OK;
 		}
 
+		// The consult's day, and the same day to be changed.
 		private void DialogConsultImg_DateChange_Load(object sender, EventArgs e)
 		{
+			string day = ConsultDay();
+			lbl_consult_date.Text = day;
+			tbx_consult_date_dest.Text = day;
 		}
 
 		private void DialogConsultImg_DateChange_Shown(object sender, EventArgs e)
 		{
+			tbx_consult_date_dest.Focus();
+			tbx_consult_date_dest.SelectAll();
+		}
+
+		// The consult day of the row, in the karte's date form (the karte's rows name it as the
+		// karte screen reads it).
+		private string ConsultDay()
+		{
+			if (_row == null || !_row.Table.Columns.Contains((string)global::g.kk.ahbi()))
+			{
+				return "";
+			}
+			object day = _row[(string)global::g.kk.ahbi()];
+			return Information.IsDate(day) ? Conversions.ToDate(day).ToString(Program.DATE_FORMATx) : Conversions.ToString(day);
 		}
 	}
 }

@@ -79,12 +79,17 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The entered comment is handed back in _pdf_comment.
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			_pdf_comment = tbx_comment.Text;
+			DialogResult = DialogResult.OK;
 		}
 
+		// The PDF's comment so far, to be edited.
 		private void DialogPdfAddEdit_Load(object sender, EventArgs e)
 		{
+			tbx_comment.Text = _pdf_comment;
 		}
 	}
 }

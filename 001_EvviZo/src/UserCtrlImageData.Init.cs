@@ -282,12 +282,20 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The control shows it has the focus with a thicker frame (m_IsToggle), as the schema
+		// thumbnails do.
 		private void OnForcusLeave(object sender, EventArgs e)
 		{
+			m_IsToggle = false;
+			pnl_imgback.BorderWidth = 1f;
+			pnl_imgback.Refresh();
 		}
 
 		private void OnForcusEnter(object sender, EventArgs e)
 		{
+			m_IsToggle = true;
+			pnl_imgback.BorderWidth = 2f;
+			pnl_imgback.Refresh();
 		}
 
 		private void pbx_img_Click(object sender, EventArgs e)
@@ -295,16 +303,42 @@ namespace EvviZo
 			g_Thumbs.setActiveFilename(m_ImgFullFilename);
 		}
 
+		// A double click on the picture asks the parent to show the file (its movie).
 		private void MoviePictureBox_MouseDoubleClick(object sender, MouseEventArgs e)
 		{
+			if (ShowMovieEvent != null)
+			{
+				ShowMovieEvent(this, e);
+			}
 		}
 
 		private void pnl_imgback_Paint(object sender, PaintEventArgs e)
 		{
+			pnl_imgback.BorderColor = m_IsToggle ? global::w.ac.colorB4 : System.Drawing.SystemColors.ControlDark;
 		}
 
+		// The file's name and its preview; a file that is no picture shows the error label instead.
 		private void UserCtrlImageData_Load(object sender, EventArgs e)
 		{
+			lbl_img_filename.Text = System.IO.Path.GetFileName(m_ImgFullFilename);
+			lbl_error.Visible = false;
+			if (Operators.CompareString(m_ImgFullFilename, "", false) == 0)
+			{
+				return;
+			}
+			try
+			{
+				using (System.IO.FileStream stream = new System.IO.FileStream(m_ImgFullFilename, System.IO.FileMode.Open, System.IO.FileAccess.Read))
+				{
+					pbx_img.Image = new System.Drawing.Bitmap(System.Drawing.Image.FromStream(stream));
+				}
+			}
+			catch (Exception)
+			{
+				pbx_img.Image = null;
+				lbl_error.Text = "表示できません";
+				lbl_error.Visible = true;
+			}
 		}
 
 		/// <summary>

@@ -191,16 +191,26 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The pane that has the focus is framed as the schema thumbnails are.
 		private void PanelEx_Paint(object sender, PaintEventArgs e)
 		{
+			pnl_imgback.BorderColor = ContainsFocus ? global::w.ac.colorB4 : System.Drawing.SystemColors.ControlDark;
 		}
 
+		// The pane is chosen: it takes the focus and tells its host.
 		private void UserCtrlImagePane1_MouseDown(object sender, EventArgs e)
 		{
+			Focus();
+			if (Select_ThumbEvent != null)
+			{
+				Select_ThumbEvent(this, e);
+			}
 		}
 
 		private void UserCtrlImagePane_Leave(object sender, EventArgs e)
 		{
+			pnl_imgback.BorderWidth = 1f;
+			pnl_imgback.Refresh();
 		}
 
 		private void UserCtrlImagePane_Load(object sender, EventArgs e)
@@ -209,6 +219,8 @@ namespace EvviZo
 
 		private void UserCtrlImagePane_Enter(object sender, EventArgs e)
 		{
+			pnl_imgback.BorderWidth = 2f;
+			pnl_imgback.Refresh();
 		}
 
 		// The names the karte's image list reads: the kind of the pane's item, its file and its number.
