@@ -153,8 +153,13 @@ namespace EvviZo
 			//
 			this.tbx_memo.Location = new System.Drawing.Point(606, 12);
 			this.tbx_memo.Name = "tbx_memo";
-			this.tbx_memo.Size = new System.Drawing.Size(160, 23);
+			this.tbx_memo.Multiline = true;
+			this.tbx_memo.ScrollBars = System.Windows.Forms.ScrollBars.Vertical;
+			this.tbx_memo.Size = new System.Drawing.Size(200, 120);
 			this.tbx_memo.TabIndex = 5;
+			this.tbx_memo.Enter += new System.EventHandler(this.TextBox_Enter);
+			this.tbx_memo.Validating += new System.ComponentModel.CancelEventHandler(this.TextBox_Validating);
+			this.tbx_memo.TextChanged += new System.EventHandler(this.UndoText_TextChanged);
 			//
 			// btn_undo
 			//
@@ -162,6 +167,7 @@ namespace EvviZo
 			this.btn_undo.Name = "btn_undo";
 			this.btn_undo.Size = new System.Drawing.Size(88, 28);
 			this.btn_undo.TabIndex = 6;
+			this.btn_undo.Click += new System.EventHandler(this.btn_undo_Click);
 			this.btn_undo.UseVisualStyleBackColor = true;
 			//
 			// pnl_ekarte_input
@@ -277,46 +283,67 @@ namespace EvviZo
 			//
 			this.pnl_admin_method.Location = new System.Drawing.Point(118, 2218);
 			this.pnl_admin_method.Name = "pnl_admin_method";
-			this.pnl_admin_method.Size = new System.Drawing.Size(200, 120);
+			this.pnl_admin_method.Size = new System.Drawing.Size(524, 80);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_PO);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_SC);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IV);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IM);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IVH);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_eye);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_nose);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_ear);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_external);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_patch);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_rectum);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_inhalant);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_foreskin);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_vagina);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_user);
+			this.pnl_admin_method.Controls.Add(this.tbx_admin_user);
 			//
 			// rbtn_admin_ear
 			//
-			this.rbtn_admin_ear.Location = new System.Drawing.Point(324, 2218);
+			this.rbtn_admin_ear.Location = new System.Drawing.Point(90, 28);
 			this.rbtn_admin_ear.Name = "rbtn_admin_ear";
-			this.rbtn_admin_ear.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_ear.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_ear.TabIndex = 26;
+			this.rbtn_admin_ear.Text = "点耳";
 			this.rbtn_admin_ear.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_nose
 			//
-			this.rbtn_admin_nose.Location = new System.Drawing.Point(450, 2218);
+			this.rbtn_admin_nose.Location = new System.Drawing.Point(4, 28);
 			this.rbtn_admin_nose.Name = "rbtn_admin_nose";
-			this.rbtn_admin_nose.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_nose.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_nose.TabIndex = 27;
+			this.rbtn_admin_nose.Text = "点鼻";
 			this.rbtn_admin_nose.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_eye
 			//
-			this.rbtn_admin_eye.Location = new System.Drawing.Point(576, 2218);
+			this.rbtn_admin_eye.Location = new System.Drawing.Point(434, 4);
 			this.rbtn_admin_eye.Name = "rbtn_admin_eye";
-			this.rbtn_admin_eye.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_eye.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_eye.TabIndex = 28;
+			this.rbtn_admin_eye.Text = "点眼";
 			this.rbtn_admin_eye.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_PO
 			//
-			this.rbtn_admin_PO.Location = new System.Drawing.Point(12, 2344);
+			this.rbtn_admin_PO.Location = new System.Drawing.Point(4, 4);
 			this.rbtn_admin_PO.Name = "rbtn_admin_PO";
-			this.rbtn_admin_PO.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_PO.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_PO.TabIndex = 29;
+			this.rbtn_admin_PO.Text = "PO";
 			this.rbtn_admin_PO.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SC
 			//
-			this.rbtn_admin_SC.Location = new System.Drawing.Point(138, 2344);
+			this.rbtn_admin_SC.Location = new System.Drawing.Point(90, 4);
 			this.rbtn_admin_SC.Name = "rbtn_admin_SC";
-			this.rbtn_admin_SC.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_SC.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_SC.TabIndex = 30;
+			this.rbtn_admin_SC.Text = "SC";
 			this.rbtn_admin_SC.UseVisualStyleBackColor = true;
 			//
 			// tbx_medicine_amount1
@@ -337,78 +364,96 @@ namespace EvviZo
 			//
 			this.pnl_medicine_amount_unit.Location = new System.Drawing.Point(596, 2344);
 			this.pnl_medicine_amount_unit.Name = "pnl_medicine_amount_unit";
-			this.pnl_medicine_amount_unit.Size = new System.Drawing.Size(200, 120);
+			this.pnl_medicine_amount_unit.Size = new System.Drawing.Size(438, 56);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_ml);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_mg);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_tablet);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_count);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_TANNI);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_packet);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_drop);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_user);
+			this.pnl_medicine_amount_unit.Controls.Add(this.tbx_medicine_unit_user);
 			//
 			// rbtn_unit_user
 			//
-			this.rbtn_unit_user.Location = new System.Drawing.Point(12, 2470);
+			this.rbtn_unit_user.Location = new System.Drawing.Point(176, 28);
 			this.rbtn_unit_user.Name = "rbtn_unit_user";
-			this.rbtn_unit_user.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_user.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_user.TabIndex = 34;
+			this.rbtn_unit_user.Text = "その他";
 			this.rbtn_unit_user.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_drop
 			//
-			this.rbtn_unit_drop.Location = new System.Drawing.Point(138, 2470);
+			this.rbtn_unit_drop.Location = new System.Drawing.Point(90, 28);
 			this.rbtn_unit_drop.Name = "rbtn_unit_drop";
-			this.rbtn_unit_drop.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_drop.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_drop.TabIndex = 35;
+			this.rbtn_unit_drop.Text = "滴";
 			this.rbtn_unit_drop.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_packet
 			//
-			this.rbtn_unit_packet.Location = new System.Drawing.Point(264, 2470);
+			this.rbtn_unit_packet.Location = new System.Drawing.Point(4, 28);
 			this.rbtn_unit_packet.Name = "rbtn_unit_packet";
-			this.rbtn_unit_packet.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_packet.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_packet.TabIndex = 36;
+			this.rbtn_unit_packet.Text = "包";
 			this.rbtn_unit_packet.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_TANNI
 			//
-			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(390, 2470);
+			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(348, 4);
 			this.rbtn_unit_TANNI.Name = "rbtn_unit_TANNI";
-			this.rbtn_unit_TANNI.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_TANNI.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_TANNI.TabIndex = 37;
+			this.rbtn_unit_TANNI.Text = "単位";
 			this.rbtn_unit_TANNI.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_count
 			//
-			this.rbtn_unit_count.Location = new System.Drawing.Point(516, 2470);
+			this.rbtn_unit_count.Location = new System.Drawing.Point(262, 4);
 			this.rbtn_unit_count.Name = "rbtn_unit_count";
-			this.rbtn_unit_count.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_count.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_count.TabIndex = 38;
+			this.rbtn_unit_count.Text = "個";
 			this.rbtn_unit_count.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_tablet
 			//
-			this.rbtn_unit_tablet.Location = new System.Drawing.Point(642, 2470);
+			this.rbtn_unit_tablet.Location = new System.Drawing.Point(176, 4);
 			this.rbtn_unit_tablet.Name = "rbtn_unit_tablet";
-			this.rbtn_unit_tablet.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_tablet.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_tablet.TabIndex = 39;
+			this.rbtn_unit_tablet.Text = "錠";
 			this.rbtn_unit_tablet.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_mg
 			//
-			this.rbtn_unit_mg.Location = new System.Drawing.Point(12, 2496);
+			this.rbtn_unit_mg.Location = new System.Drawing.Point(90, 4);
 			this.rbtn_unit_mg.Name = "rbtn_unit_mg";
-			this.rbtn_unit_mg.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_mg.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_mg.TabIndex = 40;
+			this.rbtn_unit_mg.Text = "mg";
 			this.rbtn_unit_mg.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_ml
 			//
-			this.rbtn_unit_ml.Location = new System.Drawing.Point(138, 2496);
+			this.rbtn_unit_ml.Location = new System.Drawing.Point(4, 4);
 			this.rbtn_unit_ml.Name = "rbtn_unit_ml";
-			this.rbtn_unit_ml.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_ml.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_ml.TabIndex = 41;
+			this.rbtn_unit_ml.Text = "ml";
 			this.rbtn_unit_ml.UseVisualStyleBackColor = true;
 			//
 			// tbx_medicine_unit_user
 			//
-			this.tbx_medicine_unit_user.Location = new System.Drawing.Point(264, 2496);
+			this.tbx_medicine_unit_user.Location = new System.Drawing.Point(262, 28);
 			this.tbx_medicine_unit_user.Name = "tbx_medicine_unit_user";
 			this.tbx_medicine_unit_user.Size = new System.Drawing.Size(160, 23);
 			this.tbx_medicine_unit_user.TabIndex = 42;
+			this.tbx_medicine_unit_user.Enabled = false;
 			//
 			// lbl_amount
 			//
@@ -529,26 +574,29 @@ namespace EvviZo
 			//
 			// rbtn_admin_IV
 			//
-			this.rbtn_admin_IV.Location = new System.Drawing.Point(12, 2891);
+			this.rbtn_admin_IV.Location = new System.Drawing.Point(176, 4);
 			this.rbtn_admin_IV.Name = "rbtn_admin_IV";
-			this.rbtn_admin_IV.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_IV.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_IV.TabIndex = 61;
+			this.rbtn_admin_IV.Text = "IV";
 			this.rbtn_admin_IV.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IM
 			//
-			this.rbtn_admin_IM.Location = new System.Drawing.Point(138, 2891);
+			this.rbtn_admin_IM.Location = new System.Drawing.Point(262, 4);
 			this.rbtn_admin_IM.Name = "rbtn_admin_IM";
-			this.rbtn_admin_IM.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_IM.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_IM.TabIndex = 62;
+			this.rbtn_admin_IM.Text = "IM";
 			this.rbtn_admin_IM.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IVH
 			//
-			this.rbtn_admin_IVH.Location = new System.Drawing.Point(264, 2891);
+			this.rbtn_admin_IVH.Location = new System.Drawing.Point(348, 4);
 			this.rbtn_admin_IVH.Name = "rbtn_admin_IVH";
-			this.rbtn_admin_IVH.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_IVH.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_IVH.TabIndex = 63;
+			this.rbtn_admin_IVH.Text = "IVH";
 			this.rbtn_admin_IVH.UseVisualStyleBackColor = true;
 			//
 			// Label26
@@ -559,66 +607,74 @@ namespace EvviZo
 			//
 			// rbtn_admin_rectum
 			//
-			this.rbtn_admin_rectum.Location = new System.Drawing.Point(496, 2891);
+			this.rbtn_admin_rectum.Location = new System.Drawing.Point(348, 28);
 			this.rbtn_admin_rectum.Name = "rbtn_admin_rectum";
-			this.rbtn_admin_rectum.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_rectum.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_rectum.TabIndex = 65;
+			this.rbtn_admin_rectum.Text = "直腸";
 			this.rbtn_admin_rectum.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_inhalant
 			//
-			this.rbtn_admin_inhalant.Location = new System.Drawing.Point(622, 2891);
+			this.rbtn_admin_inhalant.Location = new System.Drawing.Point(434, 28);
 			this.rbtn_admin_inhalant.Name = "rbtn_admin_inhalant";
-			this.rbtn_admin_inhalant.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_inhalant.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_inhalant.TabIndex = 66;
+			this.rbtn_admin_inhalant.Text = "吸入";
 			this.rbtn_admin_inhalant.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_patch
 			//
-			this.rbtn_admin_patch.Location = new System.Drawing.Point(12, 2917);
+			this.rbtn_admin_patch.Location = new System.Drawing.Point(262, 28);
 			this.rbtn_admin_patch.Name = "rbtn_admin_patch";
-			this.rbtn_admin_patch.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_patch.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_patch.TabIndex = 67;
+			this.rbtn_admin_patch.Text = "貼付";
 			this.rbtn_admin_patch.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_user
 			//
-			this.rbtn_admin_user.Location = new System.Drawing.Point(138, 2917);
+			this.rbtn_admin_user.Location = new System.Drawing.Point(176, 52);
 			this.rbtn_admin_user.Name = "rbtn_admin_user";
-			this.rbtn_admin_user.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_user.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_user.TabIndex = 68;
+			this.rbtn_admin_user.Text = "その他";
 			this.rbtn_admin_user.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_foreskin
 			//
-			this.rbtn_admin_foreskin.Location = new System.Drawing.Point(264, 2917);
+			this.rbtn_admin_foreskin.Location = new System.Drawing.Point(4, 52);
 			this.rbtn_admin_foreskin.Name = "rbtn_admin_foreskin";
-			this.rbtn_admin_foreskin.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_foreskin.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_foreskin.TabIndex = 69;
+			this.rbtn_admin_foreskin.Text = "包皮";
 			this.rbtn_admin_foreskin.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_vagina
 			//
-			this.rbtn_admin_vagina.Location = new System.Drawing.Point(390, 2917);
+			this.rbtn_admin_vagina.Location = new System.Drawing.Point(90, 52);
 			this.rbtn_admin_vagina.Name = "rbtn_admin_vagina";
-			this.rbtn_admin_vagina.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_vagina.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_vagina.TabIndex = 70;
+			this.rbtn_admin_vagina.Text = "膣";
 			this.rbtn_admin_vagina.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_external
 			//
-			this.rbtn_admin_external.Location = new System.Drawing.Point(516, 2917);
+			this.rbtn_admin_external.Location = new System.Drawing.Point(176, 28);
 			this.rbtn_admin_external.Name = "rbtn_admin_external";
-			this.rbtn_admin_external.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_external.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_external.TabIndex = 71;
+			this.rbtn_admin_external.Text = "外用";
 			this.rbtn_admin_external.UseVisualStyleBackColor = true;
 			//
 			// tbx_admin_user
 			//
-			this.tbx_admin_user.Location = new System.Drawing.Point(12, 2943);
+			this.tbx_admin_user.Location = new System.Drawing.Point(262, 52);
 			this.tbx_admin_user.Name = "tbx_admin_user";
 			this.tbx_admin_user.Size = new System.Drawing.Size(160, 23);
 			this.tbx_admin_user.TabIndex = 72;
+			this.tbx_admin_user.Enabled = false;
 			//
 			// btn_ps_set3
 			//
@@ -667,24 +723,14 @@ namespace EvviZo
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 3075);
+			this.AutoScroll = true;
+			this.ClientSize = new System.Drawing.Size(820, 700);
 			this.Controls.Add(this.btn_last_do);
 			this.Controls.Add(this.pnl_ps_set);
 			this.Controls.Add(this.btn_ps_set1);
 			this.Controls.Add(this.btn_ps_set2);
 			this.Controls.Add(this.btn_ps_set3);
-			this.Controls.Add(this.tbx_admin_user);
-			this.Controls.Add(this.rbtn_admin_external);
-			this.Controls.Add(this.rbtn_admin_vagina);
-			this.Controls.Add(this.rbtn_admin_foreskin);
-			this.Controls.Add(this.rbtn_admin_user);
-			this.Controls.Add(this.rbtn_admin_patch);
-			this.Controls.Add(this.rbtn_admin_inhalant);
-			this.Controls.Add(this.rbtn_admin_rectum);
 			this.Controls.Add(this.Label26);
-			this.Controls.Add(this.rbtn_admin_IVH);
-			this.Controls.Add(this.rbtn_admin_IM);
-			this.Controls.Add(this.rbtn_admin_IV);
 			this.Controls.Add(this.c1fg_medicine_list);
 			this.Controls.Add(this.cbbx_medical_type);
 			this.Controls.Add(this.cbbx_efficacy_type);
@@ -703,23 +749,9 @@ namespace EvviZo
 			this.Controls.Add(this.lbl_name);
 			this.Controls.Add(this.tbx_medicine_name);
 			this.Controls.Add(this.lbl_amount);
-			this.Controls.Add(this.tbx_medicine_unit_user);
-			this.Controls.Add(this.rbtn_unit_ml);
-			this.Controls.Add(this.rbtn_unit_mg);
-			this.Controls.Add(this.rbtn_unit_tablet);
-			this.Controls.Add(this.rbtn_unit_count);
-			this.Controls.Add(this.rbtn_unit_TANNI);
-			this.Controls.Add(this.rbtn_unit_packet);
-			this.Controls.Add(this.rbtn_unit_drop);
-			this.Controls.Add(this.rbtn_unit_user);
 			this.Controls.Add(this.pnl_medicine_amount_unit);
 			this.Controls.Add(this.cbbx_medicine_amount2);
 			this.Controls.Add(this.tbx_medicine_amount1);
-			this.Controls.Add(this.rbtn_admin_SC);
-			this.Controls.Add(this.rbtn_admin_PO);
-			this.Controls.Add(this.rbtn_admin_eye);
-			this.Controls.Add(this.rbtn_admin_nose);
-			this.Controls.Add(this.rbtn_admin_ear);
 			this.Controls.Add(this.pnl_admin_method);
 			this.Controls.Add(this.lbl_admin);
 			this.Controls.Add(this.btn_medicine_add);
@@ -746,6 +778,7 @@ namespace EvviZo
 			this.MinimizeBox = false;
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogEkarteMedicalMemo";
+			this.Text = "診療メモ";
 			this.pnl_btns.ResumeLayout(false);
 			this.pnl_ekarte_input.ResumeLayout(false);
 			this.C1DockingTab1.ResumeLayout(false);
@@ -762,92 +795,249 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The efficacy kinds of the chosen medical type (all for the first entry).
 		private void cbbx_medical_type_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			if (cbbx_medical_type.SelectedIndex <= 0)
+			{
+				SetEfficacyTypeAll();
+			}
+			else
+			{
+				SetEfficacyTypeByMedicalType(cbbx_medical_type.Text);
+			}
 		}
 
+		// The chosen medicine: its name (the cell chosen) and its efficacy.
 		private void c1fg_medicine_list_SelChange(object sender, EventArgs e)
 		{
+			DataRow row = SelectedMedicine();
+			if (row == null)
+			{
+				return;
+			}
+			int col = Math.Max(c1fg_medicine_list.Col, c1fg_medicine_list.Cols.Fixed);
+			tbx_medicine_name.Text = Conversions.ToString(c1fg_medicine_list[c1fg_medicine_list.Row, col]).Trim();
+			lbl_medicine_efficacy.Text = row.Table.Columns.Contains(modMain.MEDICINE_EFFICACY) ? Conversions.ToString(row[modMain.MEDICINE_EFFICACY]).Trim() : "";
 		}
 
+		// A double click chooses the medicine and adds it.
 		private void horse_list_DoubleClick(object sender, EventArgs e)
 		{
+			if (c1fg_medicine_list.MouseRow < c1fg_medicine_list.Rows.Fixed)
+			{
+				return;
+			}
+			c1fg_medicine_list_SelChange(sender, e);
+			btn_medicine_add_Click(sender, e);
 		}
 
 		private void c1flexGrid_Leave(object sender, EventArgs e)
 		{
+			Grid_Leave(sender, e);
 		}
 
 		private void c1flexGrid_Enter(object sender, EventArgs e)
 		{
+			Grid_Enter(sender, e);
 		}
 
+		// Editing a memo kept before: no piece writes a memo's change (the OK's insert,
+		// GetInsCmdConsultHistory, is missing too), so nothing is saved here.
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
 		}
 
+		// The route of one's own is written in its box, open while its button is chosen.
 		private void rbtn_admin_user_Click(object sender, EventArgs e)
 		{
+			tbx_admin_user.Focus();
 		}
 
 		private void rbtn_admin_user_CheckedChanged(object sender, EventArgs e)
 		{
+			tbx_admin_user.Enabled = rbtn_admin_user.Checked;
 		}
 
+		// The prescription sets 1-3 of the pet.
 		private void btn_ps_set3_Click(object sender, EventArgs e)
 		{
+			AddPsSet(3);
 		}
 
 		private void btn_ps_set2_Click(object sender, EventArgs e)
 		{
+			AddPsSet(2);
 		}
 
 		private void btn_ps_set1_Click(object sender, EventArgs e)
 		{
+			AddPsSet(1);
 		}
 
+		// The previous memo: no piece names the memo's text column or reads a memo back, so its
+		// text can't be had.
 		private void btn_last_do_Click(object sender, EventArgs e)
 		{
 		}
 
+		// The chosen medicine with its amount, unit and route goes into the memo.
 		private void btn_medicine_add_Click(object sender, EventArgs e)
 		{
+			if (Operators.CompareString(tbx_medicine_name.Text.Trim(), "", false) == 0)
+			{
+				MessageBox.Show("薬剤を選択してください。", modMain.MESSAGE_CAPTION_1, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			string entry = tbx_medicine_name.Text.Trim() + " " + tbx_medicine_amount1.Text + cbbx_medicine_amount2.Text
+				+ DialogEkarteSOAPAddEdit.CheckedCaption(pnl_medicine_amount_unit, tbx_medicine_unit_user) + " " + DialogEkarteSOAPAddEdit.CheckedCaption(pnl_admin_method, tbx_admin_user);
+			InsertText(entry.Trim());
 		}
 
+		// What is pasted into the amount keeps only its digits and point.
 		private void tbx_medicine_amount1_TextChanged(object sender, EventArgs e)
 		{
+			DialogEkarteSOAPAddEdit.KeepNumber(tbx_medicine_amount1);
 		}
 
 		private void medine_Amount1_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			DialogEkarteSOAPAddEdit.NumberKeyPress(sender, e);
 		}
 
+		// The amount's fraction: digits, the slash and the point.
 		private void cbbx_medicine_amount2_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (!char.IsControl(e.KeyChar) && !char.IsDigit(e.KeyChar) && e.KeyChar != '/' && e.KeyChar != '.')
+			{
+				e.Handled = true;
+			}
 		}
 
+		// The unit of one's own is written in its box, open while its button is chosen.
 		private void rbtn_unit_user_Click(object sender, EventArgs e)
 		{
+			tbx_medicine_unit_user.Focus();
 		}
 
 		private void rbtn_unit_user_CheckedChanged(object sender, EventArgs e)
 		{
+			tbx_medicine_unit_user.Enabled = rbtn_unit_user.Checked;
 		}
 
+		// The chosen medicine's page of the medicine database.
 		private void btn_medicine_detail_Click(object sender, EventArgs e)
 		{
+			DataRow row = SelectedMedicine();
+			if (row == null)
+			{
+				MessageBox.Show("薬剤を選択してください。", modMain.MESSAGE_CAPTION_1, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			string code = row.Table.Columns.Contains(modMain.MEDICINE_CODE) ? Conversions.ToString(row[modMain.MEDICINE_CODE]) : "";
+			using (DialogEkarteMedicalDB_Web dialog = new DialogEkarteMedicalDB_Web(code))
+			{
+				dialog.ShowDialog(this);
+			}
 		}
 
+		// Every medicine again: no search word, all kinds.
 		private void btn_medicine_all_Click(object sender, EventArgs e)
 		{
+			tbx_medicine_search.Text = "";
+			if (cbbx_medical_type.Items.Count > 0)
+			{
+				cbbx_medical_type.SelectedIndex = 0;
+			}
+			SetEfficacyTypeAll();
 		}
 
+		// The medicines whose entries hold the search word.
 		private void tbx_search_TextChanged(object sender, EventArgs e)
 		{
+			_search_word = tbx_medicine_search.Text.Trim();
+			SetMedicineList();
 		}
 
+		// The undo button puts the memo back as it was before the last insertion.
+		private void btn_undo_Click(object sender, EventArgs e)
+		{
+			RestoreUndoText(_active_textbox ?? tbx_memo);
+		}
+
+		// The text goes in at the memo's caret; the text before it is kept for the undo button.
+		private void InsertText(string text)
+		{
+			TextBox tbx = _active_textbox ?? tbx_memo;
+			tbx.Focus();
+			_undo_text = tbx.Text;
+			_undo_selection_start = tbx.SelectionStart;
+			_undo_selection_length = tbx.SelectionLength;
+			tbx.TextChanged -= this.UndoText_TextChanged;
+			tbx.SelectedText = text;
+			tbx.TextChanged += this.UndoText_TextChanged;
+		}
+
+		// The medicine of the list's chosen row.
+		private DataRow SelectedMedicine()
+		{
+			int row = c1fg_medicine_list.Row;
+			return row >= c1fg_medicine_list.Rows.Fixed && row < c1fg_medicine_list.Rows.Count ? c1fg_medicine_list.Rows[row].UserData as DataRow : null;
+		}
+
+		// The pet's prescription sets, read as the SOAP and treatment dialogs read them.
+		private DataTable _dtPsSet;
+
+		private void AddPsSet(int set_no)
+		{
+			if (_dtPsSet == null)
+			{
+				_dtPsSet = new DataTable();
+				try
+				{
+					string sql = (string)global::g.kk.ypv() + modMain.ob + (string)global::g.kk.ypw() + (string)global::g.kk.you() + modMain.i + (string)global::g.kk.ypx()
+						+ (string)global::g.kk.ypy() + (string)global::g.kk.ypz() + "@pet_id" + (string)global::g.kk.yqa();
+					using (SqlDataAdapter da = new SqlDataAdapter(sql, modMain.DBConnectionStr))
+					{
+						da.SelectCommand.Parameters.AddWithValue("@pet_id", _pet_id);
+						da.Fill(_dtPsSet);
+					}
+				}
+				catch (Exception ex)
+				{
+					MessageBox.Show(ex.Message, modMain.MESSAGE_CAPTION_4, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+				}
+			}
+			if (_dtPsSet.Rows.Count == 0)
+			{
+				return;
+			}
+			string[] columns = { (string)global::g.kk.ahbq(), (string)global::g.kk.ahbr(), (string)global::g.kk.ahbs(), (string)global::g.kk.ahbt() };
+			List<string> items = new List<string>();
+			foreach (DataRow row in _dtPsSet.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no)))
+			{
+				List<string> parts = new List<string>();
+				foreach (string column in columns)
+				{
+					if (row.Table.Columns.Contains(column))
+					{
+						parts.Add(Conversions.ToString(row[column]).Trim());
+					}
+				}
+				items.Add(string.Join(" ", parts.ToArray()).Trim());
+			}
+			if (items.Count > 0)
+			{
+				InsertText(string.Join("\r\n", items.ToArray()));
+			}
+		}
+
+		// A new memo is added with OK, a memo kept before is edited; the memo takes the focus.
 		private void DialogEkarteMemo_Shown(object sender, EventArgs e)
 		{
+			btn_ok.Visible = _data_row == null;
+			btn_edit.Visible = _data_row != null;
+			tbx_memo.Focus();
 		}
 	}
 }

@@ -50,14 +50,18 @@ namespace EvviZo
 		// .cs:490
 		private void SetMedicineList()
 		{
-			// The medicines of the chosen efficacy (all for the first entry).
+			// The medicines of the chosen efficacy (all for the first entry) that hold the search word;
+			// each row keeps its medicine.
 			DataRow[] rows = cbbx_efficacy_type.SelectedIndex <= 0
 				? _DataCommentTemplate.Select(null, modMain.MEDICINE_EFFICACY)
 				: _DataCommentTemplate.Select(modMain.MEDICINE_EFFICACY + " = '" + cbbx_efficacy_type.Text.Replace("'", "''") + "'", modMain.MEDICINE_EFFICACY);
 			c1fg_medicine_list.Rows.Count = c1fg_medicine_list.Rows.Fixed;
 			foreach (DataRow row in rows)
 			{
-				c1fg_medicine_list.AddItem(row.ItemArray);
+				if (string.IsNullOrEmpty(_search_word) || Array.Exists(row.ItemArray, value => Convert.ToString(value).Contains(_search_word)))
+				{
+					c1fg_medicine_list.AddItem(row.ItemArray).UserData = row;
+				}
 			}
 		}
 

@@ -112,6 +112,7 @@ namespace EvviZo
 			this.tbx_text.Name = "tbx_text";
 			this.tbx_text.Size = new System.Drawing.Size(160, 23);
 			this.tbx_text.TabIndex = 4;
+			this.tbx_text.TextChanged += new System.EventHandler(this.data_entry_change);
 			//
 			// btn_add_today
 			//
@@ -239,6 +240,7 @@ namespace EvviZo
 			this.btn_undo.Name = "btn_undo";
 			this.btn_undo.Size = new System.Drawing.Size(88, 28);
 			this.btn_undo.TabIndex = 20;
+			this.btn_undo.Click += new System.EventHandler(this.btn_undo_Click);
 			this.btn_undo.UseVisualStyleBackColor = true;
 			//
 			// btn_add_select_date
@@ -428,7 +430,8 @@ namespace EvviZo
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 1012);
+			this.AutoScroll = true;
+			this.ClientSize = new System.Drawing.Size(820, 700);
 			this.Controls.Add(this.lbl_consult_date);
 			this.Controls.Add(this.Label5);
 			this.Controls.Add(this.lbl_msg2);
@@ -493,8 +496,10 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The calendar's day gets its consult (SelectFormSelectConsultDay_FormClosed).
 		private void btn_add_selectday_Click(object sender, EventArgs e)
 		{
+			select_consult_day((Button)sender);
 		}
 
 		private void btn_add_consult_today_Click(object sender, EventArgs e)
@@ -508,42 +513,91 @@ namespace EvviZo
 
 		private void btn_consulthistory_add_select_date_Click(object sender, EventArgs e)
 		{
+			select_consult_day((Button)sender);
 		}
 
+		// The chosen record is deleted (delete_medical_record asks the licence and the user first).
 		private void btn_consult_del_Click(object sender, EventArgs e)
 		{
+			System.Data.DataRow row = selected_record();
+			if (row == null)
+			{
+				MessageBox.Show("削除する記録を選択してください。", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			delete_medical_record(Conversions.ToInteger(row[0]));
 		}
 
+		// The time is written as hours and minutes; what is no time is told.
 		private void c1tbx_time_Leave(object sender, EventArgs e)
 		{
+			string text = c1tbx_time.Text.Trim();
+			if (Operators.CompareString(text, "", false) == 0)
+			{
+				return;
+			}
+			DateTime time;
+			if (!DateTime.TryParse(text, out time))
+			{
+				MessageBox.Show("時刻を正しく入力してください。(例: " + DateTime.Now.ToString("HH:mm") + ")", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				c1tbx_time.Focus();
+				return;
+			}
+			c1tbx_time.Text = time.ToString("HH:mm");
 		}
 
 		private void c1tbx_time_Enter(object sender, EventArgs e)
 		{
+			c1tbx_time.SelectAll();
 		}
 
+		// The chosen record takes the entries.
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			if (this.edit_row == null)
+			{
+				MessageBox.Show("編集する記録を選択してください。", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			save_medical_record(this.edit_row);
 		}
 
 		private void btn_now_Click(object sender, EventArgs e)
 		{
+			c1tbx_time.Text = DateTime.Now.ToString("HH:mm");
 		}
 
+		// The entries become a new record of the day shown.
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			save_medical_record(null);
 		}
 
 		private void cbbx_cate_mid_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			if (this.combo_lock == 1)
+				set_edit_state(3);
 		}
 
 		private void btn_add_select_date_Click(object sender, EventArgs e)
 		{
+			select_consult_day((Button)sender);
 		}
 
 		private void Form_Load(object sender, EventArgs e)
 		{
+			lbl_consult_date.Text = this.start_date;
+			this.combo_lock = 0;
+			cbbx_attend.Items.AddRange(get_attend_items());
+			this.combo_lock = 1;
 			load_from_db();
 		}
 
@@ -553,32 +607,182 @@ namespace EvviZo
 			Close();
 		}
 
+		// A double click on a record starts writing its text.
 		private void c1fg_medical_record_DoubleClick(object sender, EventArgs e)
 		{
+			if (selected_record() != null)
+			{
+				tbx_text.Focus();
+			}
 		}
 
 		private void c1fg_medical_record_BeforeDoubleClick(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
 		{
+			c1fg_term_list_BeforeDoubleClick(sender, e);
 		}
 
+		// Entries changed and not saved are kept unless the user lets them go.
 		private void c1fg_medical_record_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
 		{
+			if (m_edit_state == 3 && e.NewRange.r1 != c1fg_medical_record.Row
+				&& MessageBox.Show("変更した内容を破棄しますか？", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+			{
+				e.Cancel = true;
+			}
 		}
 
+		// The chosen record is shown in the entries.
 		private void c1fg_medical_record_SelChange(object sender, EventArgs e)
 		{
+			System.Data.DataRow row = selected_record();
+			if (row == null)
+			{
+				return;
+			}
+			this.combo_lock = 0;
+			cbbx_cate_mid.Text = record_field(row, (string)global::g.kk.ansg());
+			cbbx_attend.Text = record_field(row, (string)global::g.kk.ansh());
+			tbx_text.Text = record_field(row, (string)global::g.kk.ansi());
+			c1tbx_time.Text = record_field(row, (string)global::g.kk.aytv());
+			tbx_bw.Text = record_field(row, (string)global::g.kk.ahba());
+			tbx_bt.Text = record_field(row, (string)global::g.kk.anwc());
+			tbx_p_rate.Text = record_field(row, (string)global::g.kk.anwd());
+			tbx_r_rate.Text = record_field(row, (string)global::g.kk.anwe());
+			string day = record_field(row, (string)global::g.kk.ahbi());
+			lbl_consult_date.Text = Operators.CompareString(day, "", false) != 0 ? day : this.start_date;
+			this.combo_lock = 1;
+			this.edit_row = row;
+			set_edit_state(2);
 		}
 
+		// While the term list has the focus the text box it writes into stands out.
 		private void c1fg_term_list_Enter(object sender, EventArgs e)
 		{
+			tbx_text.BackColor = Color.LemonChiffon;
 		}
 
+		// The chosen term goes into the text at its caret; the text before it is kept for the undo
+		// button.
 		private void c1fg_term_list_DoubleClick(object sender, EventArgs e)
 		{
+			C1.Win.C1FlexGrid.C1FlexGrid grid = c1fg_term_list;
+			if (grid.Row < grid.Rows.Fixed)
+			{
+				return;
+			}
+			string term = Conversions.ToString(grid[grid.Row, Math.Max(grid.Col, grid.Cols.Fixed)]);
+			this.origin_data = tbx_text.Text;
+			this.origin_selection_start = tbx_text.SelectionStart;
+			this.origin_cursor_index = tbx_text.SelectionStart;
+			tbx_text.Focus();
+			tbx_text.TextChanged -= data_entry_change;
+			tbx_text.SelectedText = term;
+			tbx_text.TextChanged += data_entry_change;
+			btn_undo.Enabled = true;
 		}
 
 		private void c1fg_term_list_Leave(object sender, EventArgs e)
 		{
+			tbx_text.BackColor = SystemColors.Window;
+		}
+
+		private void btn_undo_Click(object sender, EventArgs e)
+		{
+			restore_data_entry(tbx_text);
+		}
+
+		// The day-choosing calendar under the button; its day gets a consult when it closes.
+		private void select_consult_day(Button button)
+		{
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			FormSelectConsultDay select = new FormSelectConsultDay();
+			select.FormClosed += SelectFormSelectConsultDay_FormClosed;
+			select.StartPosition = FormStartPosition.Manual;
+			select.Location = button.PointToScreen(new Point(0, button.Height));
+			select.Show(this);
+		}
+
+		// The record of the list's chosen row.
+		private System.Data.DataRow selected_record()
+		{
+			int index = c1fg_medical_record.Row - c1fg_medical_record.Rows.Fixed;
+			if (this.dt_categories == null || index < 0 || index >= this.dt_categories.Rows.Count)
+			{
+				return null;
+			}
+			return this.dt_categories.Rows[index];
+		}
+
+		private static string record_field(System.Data.DataRow row, string column)
+		{
+			return row.Table.Columns.Contains(column) && !Information.IsDBNull(row[column]) ? Conversions.ToString(row[column]) : "";
+		}
+
+		/// <summary>記録を登録する (edit: 編集する記録。無ければ表示中の日の新しい記録)</summary>
+		private void save_medical_record(System.Data.DataRow edit)
+		{
+			if (Operators.CompareString((tbx_text.Text + tbx_bw.Text + tbx_bt.Text + tbx_p_rate.Text + tbx_r_rate.Text).Trim(), "", false) == 0)
+			{
+				MessageBox.Show("記録を入力してください。", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			string consult_day = Operators.CompareString(lbl_consult_date.Text, "", false) != 0 ? lbl_consult_date.Text : this.start_date;
+			try
+			{
+				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+				{
+					cn.Open();
+					SqlCommand cmd = cn.CreateCommand();
+					cmd.Transaction = cn.BeginTransaction();
+					System.Data.DataRow dr = edit ?? this.dt_categories.NewRow();
+					dr[(string)global::g.kk.ahbi()] = consult_day;
+					dr[(string)global::g.kk.ansg()] = cbbx_cate_mid.Text;
+					dr[(string)global::g.kk.ansh()] = cbbx_attend.Text;
+					dr[(string)global::g.kk.ansi()] = tbx_text.Text;
+					dr[(string)global::g.kk.aytv()] = c1tbx_time.Text;
+					dr[(string)global::g.kk.aytw()] = c1tbx_time.Text;
+					dr[(string)global::g.kk.ahba()] = tbx_bw.Text;
+					dr[(string)global::g.kk.anwc()] = tbx_bt.Text;
+					dr[(string)global::g.kk.anwd()] = tbx_p_rate.Text;
+					dr[(string)global::g.kk.anwe()] = tbx_r_rate.Text;
+					List<System.Data.DataRow> rows = new List<System.Data.DataRow>();
+					if (edit == null)
+					{
+						dr[(string)global::g.kk.ahax()] = get_consult_num(cmd, consult_day);
+						rows.Add(dr);
+					}
+					else
+					{
+						// The consult's records are written again with the edited one.
+						int consult_num = Conversions.ToInteger(edit[(string)global::g.kk.ahax()]);
+						delete_medical_record_jobs(cmd, consult_num);
+						foreach (System.Data.DataRow row in this.dt_categories.Rows)
+						{
+							if (Conversions.ToInteger(row[(string)global::g.kk.ahax()]) == consult_num)
+							{
+								rows.Add(row);
+							}
+						}
+					}
+					foreach (System.Data.DataRow row in rows)
+					{
+						int kinsf_num = add_data_medical_info(cmd, row);
+						row[(string)global::g.kk.ankh()] = kinsf_num != -1 ? (object)kinsf_num : DBNull.Value;
+						add_data_medical_job(cmd, row);
+					}
+					cmd.Transaction.Commit();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show((string)global::g.kk.anmd() + ex.Message, (string)global::g.kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			this._is_ok = true;
+			load_from_db();
 		}
 
 		// 1 while nothing is changed, 3 once an entry is edited: the OK button saves only then.

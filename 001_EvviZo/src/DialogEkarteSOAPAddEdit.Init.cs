@@ -142,9 +142,7 @@ namespace EvviZo
 			this.btn_last_do_assessment = new System.Windows.Forms.Button();
 			this.btn_last_do_objective = new System.Windows.Forms.Button();
 			this.btn_last_do_all = new System.Windows.Forms.Button();
-			this._activeRichTextBox = new System.Windows.Forms.RichTextBox();
 			this._measureRichTextBox = new System.Windows.Forms.RichTextBox();
-			this._activeTextBox = new System.Windows.Forms.TextBox();
 			this.Panel1.SuspendLayout();
 			this.gbx_problemlist.SuspendLayout();
 			this.Panel4.SuspendLayout();
@@ -208,6 +206,8 @@ namespace EvviZo
 			this.tbx_subjective.Name = "tbx_subjective";
 			this.tbx_subjective.Size = new System.Drawing.Size(160, 23);
 			this.tbx_subjective.TabIndex = 4;
+			this.tbx_subjective.Enter += new System.EventHandler(this.TextBox_Enter);
+			this.tbx_subjective.Validating += new System.ComponentModel.CancelEventHandler(this.TextBox_Validating);
 			//
 			// tbx_objective
 			//
@@ -215,6 +215,8 @@ namespace EvviZo
 			this.tbx_objective.Name = "tbx_objective";
 			this.tbx_objective.Size = new System.Drawing.Size(160, 23);
 			this.tbx_objective.TabIndex = 5;
+			this.tbx_objective.Enter += new System.EventHandler(this.TextBox_Enter);
+			this.tbx_objective.Validating += new System.ComponentModel.CancelEventHandler(this.TextBox_Validating);
 			//
 			// tbx_assessment
 			//
@@ -222,6 +224,8 @@ namespace EvviZo
 			this.tbx_assessment.Name = "tbx_assessment";
 			this.tbx_assessment.Size = new System.Drawing.Size(160, 23);
 			this.tbx_assessment.TabIndex = 6;
+			this.tbx_assessment.Enter += new System.EventHandler(this.TextBox_Enter);
+			this.tbx_assessment.Validating += new System.ComponentModel.CancelEventHandler(this.TextBox_Validating);
 			//
 			// tbx_plan
 			//
@@ -229,6 +233,8 @@ namespace EvviZo
 			this.tbx_plan.Name = "tbx_plan";
 			this.tbx_plan.Size = new System.Drawing.Size(160, 23);
 			this.tbx_plan.TabIndex = 7;
+			this.tbx_plan.Enter += new System.EventHandler(this.TextBox_Enter);
+			this.tbx_plan.Validating += new System.ComponentModel.CancelEventHandler(this.TextBox_Validating);
 			//
 			// btn_problem_add
 			//
@@ -658,78 +664,96 @@ namespace EvviZo
 			//
 			this.pnl_medicine_amount_unit.Location = new System.Drawing.Point(450, 3272);
 			this.pnl_medicine_amount_unit.Name = "pnl_medicine_amount_unit";
-			this.pnl_medicine_amount_unit.Size = new System.Drawing.Size(200, 120);
+			this.pnl_medicine_amount_unit.Size = new System.Drawing.Size(438, 56);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_ml);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_mg);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_tablet);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_count);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_TANNI);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_packet);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_drop);
+			this.pnl_medicine_amount_unit.Controls.Add(this.rbtn_unit_user);
+			this.pnl_medicine_amount_unit.Controls.Add(this.tbx_medicine_unit_user);
 			//
 			// rbtn_unit_user
 			//
-			this.rbtn_unit_user.Location = new System.Drawing.Point(656, 3272);
+			this.rbtn_unit_user.Location = new System.Drawing.Point(176, 28);
 			this.rbtn_unit_user.Name = "rbtn_unit_user";
-			this.rbtn_unit_user.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_user.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_user.TabIndex = 75;
+			this.rbtn_unit_user.Text = "その他";
 			this.rbtn_unit_user.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_drop
 			//
-			this.rbtn_unit_drop.Location = new System.Drawing.Point(12, 3398);
+			this.rbtn_unit_drop.Location = new System.Drawing.Point(90, 28);
 			this.rbtn_unit_drop.Name = "rbtn_unit_drop";
-			this.rbtn_unit_drop.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_drop.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_drop.TabIndex = 76;
+			this.rbtn_unit_drop.Text = "滴";
 			this.rbtn_unit_drop.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_packet
 			//
-			this.rbtn_unit_packet.Location = new System.Drawing.Point(138, 3398);
+			this.rbtn_unit_packet.Location = new System.Drawing.Point(4, 28);
 			this.rbtn_unit_packet.Name = "rbtn_unit_packet";
-			this.rbtn_unit_packet.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_packet.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_packet.TabIndex = 77;
+			this.rbtn_unit_packet.Text = "包";
 			this.rbtn_unit_packet.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_TANNI
 			//
-			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(264, 3398);
+			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(348, 4);
 			this.rbtn_unit_TANNI.Name = "rbtn_unit_TANNI";
-			this.rbtn_unit_TANNI.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_TANNI.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_TANNI.TabIndex = 78;
+			this.rbtn_unit_TANNI.Text = "単位";
 			this.rbtn_unit_TANNI.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_count
 			//
-			this.rbtn_unit_count.Location = new System.Drawing.Point(390, 3398);
+			this.rbtn_unit_count.Location = new System.Drawing.Point(262, 4);
 			this.rbtn_unit_count.Name = "rbtn_unit_count";
-			this.rbtn_unit_count.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_count.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_count.TabIndex = 79;
+			this.rbtn_unit_count.Text = "個";
 			this.rbtn_unit_count.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_tablet
 			//
-			this.rbtn_unit_tablet.Location = new System.Drawing.Point(516, 3398);
+			this.rbtn_unit_tablet.Location = new System.Drawing.Point(176, 4);
 			this.rbtn_unit_tablet.Name = "rbtn_unit_tablet";
-			this.rbtn_unit_tablet.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_tablet.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_tablet.TabIndex = 80;
+			this.rbtn_unit_tablet.Text = "錠";
 			this.rbtn_unit_tablet.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_mg
 			//
-			this.rbtn_unit_mg.Location = new System.Drawing.Point(642, 3398);
+			this.rbtn_unit_mg.Location = new System.Drawing.Point(90, 4);
 			this.rbtn_unit_mg.Name = "rbtn_unit_mg";
-			this.rbtn_unit_mg.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_mg.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_mg.TabIndex = 81;
+			this.rbtn_unit_mg.Text = "mg";
 			this.rbtn_unit_mg.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_ml
 			//
-			this.rbtn_unit_ml.Location = new System.Drawing.Point(12, 3424);
+			this.rbtn_unit_ml.Location = new System.Drawing.Point(4, 4);
 			this.rbtn_unit_ml.Name = "rbtn_unit_ml";
-			this.rbtn_unit_ml.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_unit_ml.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_unit_ml.TabIndex = 82;
+			this.rbtn_unit_ml.Text = "ml";
 			this.rbtn_unit_ml.UseVisualStyleBackColor = true;
 			//
 			// tbx_medicine_unit_user
 			//
-			this.tbx_medicine_unit_user.Location = new System.Drawing.Point(138, 3424);
+			this.tbx_medicine_unit_user.Location = new System.Drawing.Point(262, 28);
 			this.tbx_medicine_unit_user.Name = "tbx_medicine_unit_user";
 			this.tbx_medicine_unit_user.Size = new System.Drawing.Size(160, 23);
 			this.tbx_medicine_unit_user.TabIndex = 83;
+			this.tbx_medicine_unit_user.Enabled = false;
 			//
 			// lbl_amount
 			//
@@ -852,70 +876,94 @@ namespace EvviZo
 			//
 			this.pnl_admin_method.Location = new System.Drawing.Point(12, 3819);
 			this.pnl_admin_method.Name = "pnl_admin_method";
-			this.pnl_admin_method.Size = new System.Drawing.Size(200, 120);
+			this.pnl_admin_method.Size = new System.Drawing.Size(524, 80);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_PO);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_SC);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IV);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IM);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IVH);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_eye);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_nose);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_ear);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_external);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_patch);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_rectum);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_inhalant);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_foreskin);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_vagina);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_user);
+			this.pnl_admin_method.Controls.Add(this.tbx_admin_user);
 			//
 			// rbtn_admin_IV
 			//
-			this.rbtn_admin_IV.Location = new System.Drawing.Point(218, 3819);
+			this.rbtn_admin_IV.Location = new System.Drawing.Point(176, 4);
 			this.rbtn_admin_IV.Name = "rbtn_admin_IV";
-			this.rbtn_admin_IV.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_IV.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_IV.TabIndex = 103;
+			this.rbtn_admin_IV.Text = "IV";
 			this.rbtn_admin_IV.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IM
 			//
-			this.rbtn_admin_IM.Location = new System.Drawing.Point(344, 3819);
+			this.rbtn_admin_IM.Location = new System.Drawing.Point(262, 4);
 			this.rbtn_admin_IM.Name = "rbtn_admin_IM";
-			this.rbtn_admin_IM.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_IM.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_IM.TabIndex = 104;
+			this.rbtn_admin_IM.Text = "IM";
 			this.rbtn_admin_IM.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_ear
 			//
-			this.rbtn_admin_ear.Location = new System.Drawing.Point(470, 3819);
+			this.rbtn_admin_ear.Location = new System.Drawing.Point(90, 28);
 			this.rbtn_admin_ear.Name = "rbtn_admin_ear";
-			this.rbtn_admin_ear.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_ear.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_ear.TabIndex = 105;
+			this.rbtn_admin_ear.Text = "点耳";
 			this.rbtn_admin_ear.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_nose
 			//
-			this.rbtn_admin_nose.Location = new System.Drawing.Point(596, 3819);
+			this.rbtn_admin_nose.Location = new System.Drawing.Point(4, 28);
 			this.rbtn_admin_nose.Name = "rbtn_admin_nose";
-			this.rbtn_admin_nose.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_nose.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_nose.TabIndex = 106;
+			this.rbtn_admin_nose.Text = "点鼻";
 			this.rbtn_admin_nose.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_eye
 			//
-			this.rbtn_admin_eye.Location = new System.Drawing.Point(12, 3945);
+			this.rbtn_admin_eye.Location = new System.Drawing.Point(434, 4);
 			this.rbtn_admin_eye.Name = "rbtn_admin_eye";
-			this.rbtn_admin_eye.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_eye.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_eye.TabIndex = 107;
+			this.rbtn_admin_eye.Text = "点眼";
 			this.rbtn_admin_eye.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_PO
 			//
-			this.rbtn_admin_PO.Location = new System.Drawing.Point(138, 3945);
+			this.rbtn_admin_PO.Location = new System.Drawing.Point(4, 4);
 			this.rbtn_admin_PO.Name = "rbtn_admin_PO";
-			this.rbtn_admin_PO.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_PO.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_PO.TabIndex = 108;
+			this.rbtn_admin_PO.Text = "PO";
 			this.rbtn_admin_PO.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SC
 			//
-			this.rbtn_admin_SC.Location = new System.Drawing.Point(264, 3945);
+			this.rbtn_admin_SC.Location = new System.Drawing.Point(90, 4);
 			this.rbtn_admin_SC.Name = "rbtn_admin_SC";
-			this.rbtn_admin_SC.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_SC.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_SC.TabIndex = 109;
+			this.rbtn_admin_SC.Text = "SC";
 			this.rbtn_admin_SC.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IVH
 			//
-			this.rbtn_admin_IVH.Location = new System.Drawing.Point(390, 3945);
+			this.rbtn_admin_IVH.Location = new System.Drawing.Point(348, 4);
 			this.rbtn_admin_IVH.Name = "rbtn_admin_IVH";
-			this.rbtn_admin_IVH.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_IVH.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_IVH.TabIndex = 110;
+			this.rbtn_admin_IVH.Text = "IVH";
 			this.rbtn_admin_IVH.UseVisualStyleBackColor = true;
 			//
 			// Label26
@@ -956,66 +1004,74 @@ namespace EvviZo
 			//
 			// rbtn_admin_external
 			//
-			this.rbtn_admin_external.Location = new System.Drawing.Point(500, 3971);
+			this.rbtn_admin_external.Location = new System.Drawing.Point(176, 28);
 			this.rbtn_admin_external.Name = "rbtn_admin_external";
-			this.rbtn_admin_external.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_external.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_external.TabIndex = 116;
+			this.rbtn_admin_external.Text = "外用";
 			this.rbtn_admin_external.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_patch
 			//
-			this.rbtn_admin_patch.Location = new System.Drawing.Point(626, 3971);
+			this.rbtn_admin_patch.Location = new System.Drawing.Point(262, 28);
 			this.rbtn_admin_patch.Name = "rbtn_admin_patch";
-			this.rbtn_admin_patch.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_patch.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_patch.TabIndex = 117;
+			this.rbtn_admin_patch.Text = "貼付";
 			this.rbtn_admin_patch.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_rectum
 			//
-			this.rbtn_admin_rectum.Location = new System.Drawing.Point(12, 4097);
+			this.rbtn_admin_rectum.Location = new System.Drawing.Point(348, 28);
 			this.rbtn_admin_rectum.Name = "rbtn_admin_rectum";
-			this.rbtn_admin_rectum.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_rectum.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_rectum.TabIndex = 118;
+			this.rbtn_admin_rectum.Text = "直腸";
 			this.rbtn_admin_rectum.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_inhalant
 			//
-			this.rbtn_admin_inhalant.Location = new System.Drawing.Point(138, 4097);
+			this.rbtn_admin_inhalant.Location = new System.Drawing.Point(434, 28);
 			this.rbtn_admin_inhalant.Name = "rbtn_admin_inhalant";
-			this.rbtn_admin_inhalant.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_inhalant.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_inhalant.TabIndex = 119;
+			this.rbtn_admin_inhalant.Text = "吸入";
 			this.rbtn_admin_inhalant.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_user
 			//
-			this.rbtn_admin_user.Location = new System.Drawing.Point(264, 4097);
+			this.rbtn_admin_user.Location = new System.Drawing.Point(176, 52);
 			this.rbtn_admin_user.Name = "rbtn_admin_user";
-			this.rbtn_admin_user.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_user.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_user.TabIndex = 120;
+			this.rbtn_admin_user.Text = "その他";
 			this.rbtn_admin_user.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_foreskin
 			//
-			this.rbtn_admin_foreskin.Location = new System.Drawing.Point(390, 4097);
+			this.rbtn_admin_foreskin.Location = new System.Drawing.Point(4, 52);
 			this.rbtn_admin_foreskin.Name = "rbtn_admin_foreskin";
-			this.rbtn_admin_foreskin.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_foreskin.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_foreskin.TabIndex = 121;
+			this.rbtn_admin_foreskin.Text = "包皮";
 			this.rbtn_admin_foreskin.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_vagina
 			//
-			this.rbtn_admin_vagina.Location = new System.Drawing.Point(516, 4097);
+			this.rbtn_admin_vagina.Location = new System.Drawing.Point(90, 52);
 			this.rbtn_admin_vagina.Name = "rbtn_admin_vagina";
-			this.rbtn_admin_vagina.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_admin_vagina.Size = new System.Drawing.Size(82, 20);
 			this.rbtn_admin_vagina.TabIndex = 122;
+			this.rbtn_admin_vagina.Text = "膣";
 			this.rbtn_admin_vagina.UseVisualStyleBackColor = true;
 			//
 			// tbx_admin_user
 			//
-			this.tbx_admin_user.Location = new System.Drawing.Point(12, 4123);
+			this.tbx_admin_user.Location = new System.Drawing.Point(262, 52);
 			this.tbx_admin_user.Name = "tbx_admin_user";
 			this.tbx_admin_user.Size = new System.Drawing.Size(160, 23);
 			this.tbx_admin_user.TabIndex = 123;
+			this.tbx_admin_user.Enabled = false;
 			//
 			// btn_last_do_subject
 			//
@@ -1057,26 +1113,13 @@ namespace EvviZo
 			this.btn_last_do_all.TabIndex = 128;
 			this.btn_last_do_all.UseVisualStyleBackColor = true;
 			//
-			// _activeRichTextBox
-			//
-			this._activeRichTextBox.Location = new System.Drawing.Point(12, 4157);
-			this._activeRichTextBox.Name = "_activeRichTextBox";
-			this._activeRichTextBox.Size = new System.Drawing.Size(300, 120);
-			this._activeRichTextBox.TabIndex = 129;
-			//
 			// _measureRichTextBox
 			//
 			this._measureRichTextBox.Location = new System.Drawing.Point(318, 4157);
 			this._measureRichTextBox.Name = "_measureRichTextBox";
 			this._measureRichTextBox.Size = new System.Drawing.Size(300, 120);
 			this._measureRichTextBox.TabIndex = 130;
-			//
-			// _activeTextBox
-			//
-			this._activeTextBox.Location = new System.Drawing.Point(624, 4157);
-			this._activeTextBox.Name = "_activeTextBox";
-			this._activeTextBox.Size = new System.Drawing.Size(160, 23);
-			this._activeTextBox.TabIndex = 131;
+			this._measureRichTextBox.Visible = false;
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
 			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage3);
@@ -1087,36 +1130,19 @@ namespace EvviZo
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 4289);
-			this.Controls.Add(this._activeTextBox);
+			this.AutoScroll = true;
+			this.ClientSize = new System.Drawing.Size(820, 700);
 			this.Controls.Add(this._measureRichTextBox);
-			this.Controls.Add(this._activeRichTextBox);
 			this.Controls.Add(this.btn_last_do_all);
 			this.Controls.Add(this.btn_last_do_objective);
 			this.Controls.Add(this.btn_last_do_assessment);
 			this.Controls.Add(this.btn_last_do_plan);
 			this.Controls.Add(this.btn_last_do_subject);
-			this.Controls.Add(this.tbx_admin_user);
-			this.Controls.Add(this.rbtn_admin_vagina);
-			this.Controls.Add(this.rbtn_admin_foreskin);
-			this.Controls.Add(this.rbtn_admin_user);
-			this.Controls.Add(this.rbtn_admin_inhalant);
-			this.Controls.Add(this.rbtn_admin_rectum);
-			this.Controls.Add(this.rbtn_admin_patch);
-			this.Controls.Add(this.rbtn_admin_external);
 			this.Controls.Add(this.btn_ps_set2);
 			this.Controls.Add(this.btn_ps_set1);
 			this.Controls.Add(this.btn_ps_set3);
 			this.Controls.Add(this.pnl_ps_set);
 			this.Controls.Add(this.Label26);
-			this.Controls.Add(this.rbtn_admin_IVH);
-			this.Controls.Add(this.rbtn_admin_SC);
-			this.Controls.Add(this.rbtn_admin_PO);
-			this.Controls.Add(this.rbtn_admin_eye);
-			this.Controls.Add(this.rbtn_admin_nose);
-			this.Controls.Add(this.rbtn_admin_ear);
-			this.Controls.Add(this.rbtn_admin_IM);
-			this.Controls.Add(this.rbtn_admin_IV);
 			this.Controls.Add(this.pnl_admin_method);
 			this.Controls.Add(this.c1fg_medicine_list);
 			this.Controls.Add(this.cbbx_medical_type);
@@ -1136,15 +1162,6 @@ namespace EvviZo
 			this.Controls.Add(this.lbl_name);
 			this.Controls.Add(this.tbx_medicine_name);
 			this.Controls.Add(this.lbl_amount);
-			this.Controls.Add(this.tbx_medicine_unit_user);
-			this.Controls.Add(this.rbtn_unit_ml);
-			this.Controls.Add(this.rbtn_unit_mg);
-			this.Controls.Add(this.rbtn_unit_tablet);
-			this.Controls.Add(this.rbtn_unit_count);
-			this.Controls.Add(this.rbtn_unit_TANNI);
-			this.Controls.Add(this.rbtn_unit_packet);
-			this.Controls.Add(this.rbtn_unit_drop);
-			this.Controls.Add(this.rbtn_unit_user);
 			this.Controls.Add(this.pnl_medicine_amount_unit);
 			this.Controls.Add(this.cbbx_medicine_amount2);
 			this.Controls.Add(this.tbx_medicine_amount1);
@@ -1247,100 +1264,185 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The medicine panel: the chosen medicine, its amount, unit and route go into the entry box.
 		private void FY(object sender, EventArgs e)
 		{
+			AddMedicine();
 		}
 
 		private void A(object sender, KeyPressEventArgs e)
 		{
+			NumberKeyPress(sender, e);
 		}
 
+		// What is pasted into the amount keeps only its digits and point.
 		private void gK(object sender, EventArgs e)
 		{
+			KeepNumber(tbx_medicine_amount1);
 		}
 
+		// The amount's fraction: digits, the slash and the point.
 		private void j(object sender, KeyPressEventArgs e)
 		{
+			if (!char.IsControl(e.KeyChar) && !char.IsDigit(e.KeyChar) && e.KeyChar != '/' && e.KeyChar != '.')
+			{
+				e.Handled = true;
+			}
 		}
 
+		// The unit of one's own is written in its box, open while its button is chosen.
 		private void gq(object sender, EventArgs e)
 		{
+			tbx_medicine_unit_user.Focus();
 		}
 
 		private void gz(object sender, EventArgs e)
 		{
+			tbx_medicine_unit_user.Enabled = rbtn_unit_user.Checked;
 		}
 
+		// The chosen medicine's page of the medicine database.
 		private void gr(object sender, EventArgs e)
 		{
+			DataRow row = SelectedMedicine();
+			if (row == null)
+			{
+				MessageBox.Show("薬剤を選択してください。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			string code = row.Table.Columns.Contains(global::w.ac.MEDICINE_CODE) ? Conversions.ToString(row[global::w.ac.MEDICINE_CODE]) : "";
+			using (DialogEkarteMedicalDB_Web dialog = new DialogEkarteMedicalDB_Web(code))
+			{
+				dialog.ShowDialog(this);
+			}
 		}
 
+		// Every medicine again: no search word, all kinds.
 		private void gH(object sender, EventArgs e)
 		{
+			tbx_medicine_search.Text = "";
+			if (cbbx_medical_type.Items.Count > 0)
+			{
+				cbbx_medical_type.SelectedIndex = 0;
+			}
+			if (cbbx_efficacy_type.Items.Count > 0)
+			{
+				cbbx_efficacy_type.SelectedIndex = 0;
+			}
+			u();
 		}
 
+		// The medicines whose entries hold the search word.
 		private void xZ(object sender, EventArgs e)
 		{
+			_searchText = tbx_medicine_search.Text.Trim();
+			u();
 		}
 
+		// The efficacy kinds of the chosen medical type (all for the first entry).
 		private void gv(object sender, EventArgs e)
 		{
+			if (_medicineTable == null)
+			{
+				return;
+			}
+			if (cbbx_medical_type.SelectedIndex <= 0)
+			{
+				LoadEfficacyList();
+			}
+			else
+			{
+				LoadEfficacyList(cbbx_medical_type.Text);
+			}
 		}
 
+		// The list marks the entry box while it has the focus, as the phrase lists do.
 		private void gW(object sender, EventArgs e)
 		{
+			PhraseGrid_Enter(sender, e);
 		}
 
+		// The chosen medicine: its name (the cell chosen) and its efficacy.
 		private void FI(object sender, EventArgs e)
 		{
+			DataRow row = SelectedMedicine();
+			if (row == null)
+			{
+				return;
+			}
+			int col = Math.Max(c1fg_medicine_list.Col, c1fg_medicine_list.Cols.Fixed);
+			tbx_medicine_name.Text = Conversions.ToString(c1fg_medicine_list[c1fg_medicine_list.Row, col]).Trim();
+			string efficacy = (string)global::g.kk.yqm();
+			lbl_medicine_efficacy.Text = row.Table.Columns.Contains(efficacy) ? Conversions.ToString(row[efficacy]).Trim() : "";
 		}
 
+		// A double click chooses the medicine and adds it.
 		private void FZ(object sender, EventArgs e)
 		{
+			if (c1fg_medicine_list.MouseRow < c1fg_medicine_list.Rows.Fixed)
+			{
+				return;
+			}
+			FI(sender, e);
+			AddMedicine();
 		}
 
 		private void Fp(object sender, EventArgs e)
 		{
+			PhraseGrid_Leave(sender, e);
 		}
 
+		// The prescription sets 1-3 of the pet.
 		private void gE(object sender, EventArgs e)
 		{
+			AddPsSet(3);
 		}
 
 		private void gt(object sender, EventArgs e)
 		{
+			AddPsSet(1);
 		}
 
 		private void gM(object sender, EventArgs e)
 		{
+			AddPsSet(2);
 		}
 
+		// The route of one's own is written in its box, open while its button is chosen.
 		private void g1(object sender, EventArgs e)
 		{
+			tbx_admin_user.Focus();
 		}
 
 		private void gy(object sender, EventArgs e)
 		{
+			tbx_admin_user.Enabled = rbtn_admin_user.Checked;
 		}
 
+		// Last do: the pet's previous SOAP into its box (all four boxes for all).
 		private void F4(object sender, EventArgs e)
 		{
+			LastDo(DialogEkarteLastDo.DispMode.SOAP_Subject);
 		}
 
 		private void Fu(object sender, EventArgs e)
 		{
+			LastDo(DialogEkarteLastDo.DispMode.SOAP_Plan);
 		}
 
 		private void Fl(object sender, EventArgs e)
 		{
+			LastDo(DialogEkarteLastDo.DispMode.SOAP_Assessment);
 		}
 
 		private void Fi(object sender, EventArgs e)
 		{
+			LastDo(DialogEkarteLastDo.DispMode.SOAP_Objective);
 		}
 
 		private void Fm(object sender, EventArgs e)
 		{
+			LastDo(DialogEkarteLastDo.DispMode.SOAP_All);
 		}
 
 		private void __n5feceb66ffc86f38d952786c(object sender, EventArgs e)
@@ -1348,24 +1450,35 @@ namespace EvviZo
 			SaveSoap();
 		}
 
+		// The vital signs take numbers only.
 		private void V(object sender, KeyPressEventArgs e)
 		{
+			NumberKeyPress(sender, e);
 		}
 
 		private void D(object sender, KeyPressEventArgs e)
 		{
+			NumberKeyPress(sender, e);
 		}
 
 		private void __ne7f6c011776e8db7cd330b54(object sender, KeyPressEventArgs e)
 		{
+			NumberKeyPress(sender, e);
 		}
 
 		private void R(object sender, KeyPressEventArgs e)
 		{
+			NumberKeyPress(sender, e);
 		}
 
+		// Enter after the doctor goes on to the next entry.
 		private void T(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				SendKeys.Send(MainModule.Common.GetSendKeyText());
+			}
 		}
 
 		private void __n4e07408562bedb8b60ce05c1(object sender, EventArgs e)
@@ -1373,32 +1486,292 @@ namespace EvviZo
 			SaveSoap();
 		}
 
+		// The objective's line numbers follow its scrolling.
 		private void F5(object sender, EventArgs e)
 		{
+			int first = rtbx_objective.GetLineFromCharIndex(rtbx_objective.GetCharIndexFromPosition(new System.Drawing.Point(1, 1)));
+			if (first == _firstVisibleLine)
+			{
+				return;
+			}
+			_firstVisibleLine = first;
+			int index = rtbx_objective_line_num.GetFirstCharIndexFromLine(first);
+			if (index >= 0)
+			{
+				rtbx_objective_line_num.SelectionStart = index;
+				rtbx_objective_line_num.ScrollToCaret();
+			}
 		}
 
+		// The line numbers follow the objective's lines.
 		private void FU(object sender, EventArgs e)
 		{
+			int count = GetLineCount(rtbx_objective.Text);
+			if (count != _lineCount)
+			{
+				_lineCount = count;
+				System.Text.StringBuilder numbers = new System.Text.StringBuilder();
+				for (int line = 1; line <= count; line++)
+				{
+					numbers.Append(line == 1 ? "" : "\n").Append(line);
+				}
+				rtbx_objective_line_num.Text = numbers.ToString();
+			}
+			_firstVisibleLine = -1;
+			F5(sender, e);
 		}
 
+		// The line numbers are not written in: the focus goes on to the objective.
 		private void Fo(object sender, EventArgs e)
 		{
+			rtbx_objective.Focus();
 		}
 
+		// Undo: each box goes back to its text before the last insertion (else its own last edit).
 		private void Fn(object sender, EventArgs e)
 		{
+			UndoBox(tbx_subjective);
 		}
 
 		private void FC(object sender, EventArgs e)
 		{
+			UndoBox(tbx_plan);
 		}
 
 		private void Ff(object sender, EventArgs e)
 		{
+			UndoBox(tbx_assessment);
 		}
 
 		private void Fk(object sender, EventArgs e)
 		{
+			UndoBox(tbx_objective);
+		}
+
+		// The box of the last insertion and its text before it.
+		private TextBoxBase _undoBox;
+
+		// The box the medicines and sets go into: the box entered last, else the plan.
+		private TextBoxBase EntryBox()
+		{
+			if (_activeRichTextBox != null)
+			{
+				return _activeRichTextBox;
+			}
+			return _activeTextBox != null ? (TextBoxBase)_activeTextBox : tbx_plan;
+		}
+
+		// The text goes in at the box's caret; the box's text before it is kept for its undo button.
+		private void InsertText(TextBoxBase box, string text)
+		{
+			box.Focus();
+			_undoBox = box;
+			_undoText = box.Text;
+			_undoSelectionStart = box.SelectionStart;
+			box.SelectedText = text;
+		}
+
+		private void UndoBox(TextBoxBase box)
+		{
+			box.Focus();
+			if (_undoText != null && _undoBox == box)
+			{
+				box.Text = _undoText;
+				box.SelectionStart = Math.Min(_undoSelectionStart, box.TextLength);
+				_undoText = null;
+				_undoBox = null;
+				return;
+			}
+			box.Undo();
+		}
+
+		// The chosen medicine with its amount, unit and route, as one entry.
+		private void AddMedicine()
+		{
+			if (Operators.CompareString(tbx_medicine_name.Text.Trim(), "", false) == 0)
+			{
+				MessageBox.Show("薬剤を選択してください。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			string entry = tbx_medicine_name.Text.Trim() + " " + tbx_medicine_amount1.Text + cbbx_medicine_amount2.Text
+				+ CheckedCaption(pnl_medicine_amount_unit, tbx_medicine_unit_user) + " " + CheckedCaption(pnl_admin_method, tbx_admin_user);
+			InsertText(EntryBox(), entry.Trim());
+		}
+
+		// The chosen button's caption of a panel (the box's text for the button of one's own).
+		internal static string CheckedCaption(Control panel, TextBox userBox)
+		{
+			foreach (Control control in panel.Controls)
+			{
+				RadioButton radio = control as RadioButton;
+				if (radio != null && radio.Checked)
+				{
+					return radio.Name.EndsWith("_user") ? userBox.Text.Trim() : radio.Text;
+				}
+			}
+			return "";
+		}
+
+		// Digits and one point; Enter goes on to the next entry, other keys are refused.
+		internal static void NumberKeyPress(object sender, KeyPressEventArgs e)
+		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				SendKeys.Send(MainModule.Common.GetSendKeyText());
+				return;
+			}
+			if (char.IsControl(e.KeyChar) || char.IsDigit(e.KeyChar))
+			{
+				return;
+			}
+			e.Handled = e.KeyChar != '.' || ((Control)sender).Text.Contains(".");
+		}
+
+		internal static void KeepNumber(TextBox box)
+		{
+			string number = "";
+			foreach (char c in box.Text)
+			{
+				if (char.IsDigit(c) || (c == '.' && !number.Contains(".")))
+				{
+					number += c;
+				}
+			}
+			if (Operators.CompareString(number, box.Text, false) != 0)
+			{
+				box.Text = number;
+				box.SelectionStart = number.Length;
+			}
+		}
+
+		// The medicine of the list's chosen row.
+		private DataRow SelectedMedicine()
+		{
+			int row = c1fg_medicine_list.Row;
+			return row >= c1fg_medicine_list.Rows.Fixed && row < c1fg_medicine_list.Rows.Count ? c1fg_medicine_list.Rows[row].UserData as DataRow : null;
+		}
+
+		// The set's items (the pet's prescription sets, read as the treatment dialog reads them) go
+		// into the entry box.
+		private void AddPsSet(int set_no)
+		{
+			if (_lastSoapTable == null)
+			{
+				LoadLastSoapTable();
+			}
+			if (_lastSoapTable.Rows.Count == 0)
+			{
+				return;
+			}
+			string[] columns = { (string)global::g.kk.ahbq(), (string)global::g.kk.ahbr(), (string)global::g.kk.ahbs(), (string)global::g.kk.ahbt() };
+			List<string> items = new List<string>();
+			foreach (DataRow row in _lastSoapTable.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no)))
+			{
+				List<string> parts = new List<string>();
+				foreach (string column in columns)
+				{
+					if (row.Table.Columns.Contains(column))
+					{
+						parts.Add(Conversions.ToString(row[column]).Trim());
+					}
+				}
+				items.Add(string.Join(" ", parts.ToArray()).Trim());
+			}
+			if (items.Count > 0)
+			{
+				InsertText(EntryBox(), string.Join("\r\n", items.ToArray()));
+			}
+		}
+
+		// The pet's latest SOAP of another consult, as SaveSoap writes it.
+		private bool LoadLastSoap()
+		{
+			DataTable table = new DataTable();
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					command.CommandText = "SELECT TOP 1 subjective, objective, assessment, plan FROM " + global::w.ac.TBL_SOAP
+						+ " WHERE pet_id = @pet_id AND history_id <> @history_id ORDER BY upd_date DESC";
+					command.Parameters.AddWithValue("@pet_id", _patientId);
+					command.Parameters.AddWithValue("@history_id", _historyId);
+					table.Load(command.ExecuteReader());
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("前回のSOAPを読み込めませんでした。" + ex.Message, "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return false;
+			}
+			if (table.Rows.Count == 0)
+			{
+				MessageBox.Show("前回のSOAPはありません。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Information);
+				return false;
+			}
+			DataRow last = table.Rows[0];
+			_lastSubjective = Conversions.ToString(last["subjective"]);
+			_lastObjective = Conversions.ToString(last["objective"]);
+			_lastAssessment = Conversions.ToString(last["assessment"]);
+			_lastPlan = Conversions.ToString(last["plan"]);
+			return true;
+		}
+
+		// The previous SOAP goes into its boxes; boxes that hold text ask first whether it replaces
+		// their text or is added at the caret.
+		private void LastDo(DialogEkarteLastDo.DispMode mode)
+		{
+			if (_lastSubjective == null && !LoadLastSoap())
+			{
+				return;
+			}
+			List<TextBox> boxes = new List<TextBox>();
+			List<string> texts = new List<string>();
+			if (mode == DialogEkarteLastDo.DispMode.SOAP_Subject || mode == DialogEkarteLastDo.DispMode.SOAP_All)
+			{
+				boxes.Add(tbx_subjective);
+				texts.Add(_lastSubjective);
+			}
+			if (mode == DialogEkarteLastDo.DispMode.SOAP_Objective || mode == DialogEkarteLastDo.DispMode.SOAP_All)
+			{
+				boxes.Add(tbx_objective);
+				texts.Add(_lastObjective);
+			}
+			if (mode == DialogEkarteLastDo.DispMode.SOAP_Assessment || mode == DialogEkarteLastDo.DispMode.SOAP_All)
+			{
+				boxes.Add(tbx_assessment);
+				texts.Add(_lastAssessment);
+			}
+			if (mode == DialogEkarteLastDo.DispMode.SOAP_Plan || mode == DialogEkarteLastDo.DispMode.SOAP_All)
+			{
+				boxes.Add(tbx_plan);
+				texts.Add(_lastPlan);
+			}
+			bool overwrite = false;
+			if (boxes.Exists(box => Operators.CompareString(box.Text, "", false) != 0))
+			{
+				using (DialogEkarteLastDo dialog = new DialogEkarteLastDo(mode))
+				{
+					if (dialog.ShowDialog(this) != DialogResult.OK)
+					{
+						return;
+					}
+					overwrite = dialog.IsOverwrite;
+				}
+			}
+			for (int i = 0; i < boxes.Count; i++)
+			{
+				if (overwrite)
+				{
+					boxes[i].Text = texts[i];
+				}
+				else
+				{
+					InsertText(boxes[i], texts[i]);
+				}
+			}
 		}
 
 		// The load steps of the form: phrases, medicines, then their efficacy kinds.
@@ -1429,7 +1802,8 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// The medicine list shows the medicines of the chosen efficacy (all for the first entry).
+		/// The medicine list shows the medicines of the chosen efficacy (all for the first entry) that
+		/// hold the search word.
 		/// </summary>
 		private void u()
 		{
@@ -1440,10 +1814,15 @@ namespace EvviZo
 			DataRow[] rows = cbbx_efficacy_type.SelectedIndex <= 0
 				? _medicineTable.Select(null, (string)global::g.kk.yqm())
 				: _medicineTable.Select((string)global::g.kk.yqm() + " = '" + cbbx_efficacy_type.Text.Replace("'", "''") + "'", (string)global::g.kk.yqm());
+			if (!string.IsNullOrEmpty(_searchText))
+			{
+				rows = Array.FindAll(rows, row => Array.Exists(row.ItemArray, value => Conversions.ToString(value).Contains(_searchText)));
+			}
 			c1fg_medicine_list.Rows.Count = c1fg_medicine_list.Rows.Fixed + rows.Length;
 			c1fg_medicine_list.Cols.Count = Math.Max(c1fg_medicine_list.Cols.Count, _medicineTable.Columns.Count);
 			for (int r = 0; r < rows.Length; r++)
 			{
+				c1fg_medicine_list.Rows[r + c1fg_medicine_list.Rows.Fixed].UserData = rows[r];
 				for (int c = 0; c < _medicineTable.Columns.Count; c++)
 				{
 					c1fg_medicine_list[r + c1fg_medicine_list.Rows.Fixed, c] = rows[r][c];

@@ -675,8 +675,25 @@ namespace EvviZo
 			//
 			this.ImageKit1.Location = new System.Drawing.Point(106, 1809);
 			this.ImageKit1.Name = "ImageKit1";
-			this.ImageKit1.Size = new System.Drawing.Size(200, 200);
+			this.ImageKit1.Size = new System.Drawing.Size(800, 500);
 			this.ImageKit1.TabIndex = 74;
+			this.ImageKit1.AllowDrop = true;
+			this.ImageKit1.ContextMenuStrip = this.ContextMenuStrip1;
+			//
+			// ContextMenuStrip1
+			//
+			this.ContextMenuStrip1.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { this.context_item_movefront, this.context_item_moveforwardone, this.context_item_movebackone, this.context_item_moveback, this.context_item_delete });
+			this.ContextMenuStrip1.Name = "ContextMenuStrip1";
+			this.context_item_movefront.Name = "context_item_movefront";
+			this.context_item_movefront.Text = "最前面へ移動";
+			this.context_item_moveforwardone.Name = "context_item_moveforwardone";
+			this.context_item_moveforwardone.Text = "前面へ移動";
+			this.context_item_movebackone.Name = "context_item_movebackone";
+			this.context_item_movebackone.Text = "背面へ移動";
+			this.context_item_moveback.Name = "context_item_moveback";
+			this.context_item_moveback.Text = "最背面へ移動";
+			this.context_item_delete.Name = "context_item_delete";
+			this.context_item_delete.Text = "削除";
 			//
 			// VScrollBar1
 			//
@@ -851,6 +868,7 @@ namespace EvviZo
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+			this.AutoScroll = true;
 			this.ClientSize = new System.Drawing.Size(820, 2500);
 			this.Controls.Add(this.__pbx_annotation_color);
 			this.Controls.Add(this.__pnl_textedit);
@@ -978,66 +996,178 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The drawing is shown and drawn on (on) or hidden with its buttons (off).
 		private void rbtn_anno_off_Click(object sender, EventArgs e)
 		{
+			__SelectedShape = null;
+			pnl_annotatoin_buttons.Enabled = false;
+			Redraw_Schema();
 		}
 
 		private void rbtn_anno_on_Click(object sender, EventArgs e)
 		{
+			pnl_annotatoin_buttons.Enabled = true;
+			Redraw_Schema();
 		}
 
+		// The object being drawn is finished (a text asks for its words); one of no size is dropped.
 		private void ImageKit1_MouseUp(object sender, MouseEventArgs e)
 		{
+			if (__DrawingShape == null)
+			{
+				return;
+			}
+			SchemaShape p_shape = __DrawingShape;
+			__DrawingShape = null;
+			if (p_shape.Mode == DrawMode.Text)
+			{
+				Add_Text(p_shape.Points[0], null);
+				return;
+			}
+			if (p_shape.Points[0] != p_shape.Points[p_shape.Points.Count - 1])
+			{
+				__Shapes.Add(p_shape);
+			}
+			Redraw_Schema();
 		}
 
+		// The line follows the mouse; the chosen object is moved with it in select mode.
 		private void ImageKit1_MouseMove(object sender, MouseEventArgs e)
 		{
+			if (e.Button != MouseButtons.Left)
+			{
+				return;
+			}
+			if (__DrawingShape != null && __DrawingShape.Mode != DrawMode.Text)
+			{
+				if (__DrawingShape.Mode == DrawMode.FreeHand)
+				{
+					__DrawingShape.Points.Add(e.Location);
+				}
+				else
+				{
+					__DrawingShape.Points[1] = e.Location;
+				}
+				Redraw_Schema();
+			}
+			else if (CurrentDrawMode == DrawMode.Select && __SelectedShape != null)
+			{
+				for (int p_index = 0; p_index < __SelectedShape.Points.Count; p_index++)
+				{
+					Point p_point = __SelectedShape.Points[p_index];
+					p_point.Offset(e.X - __MovePoint.X, e.Y - __MovePoint.Y);
+					__SelectedShape.Points[p_index] = p_point;
+				}
+				__MovePoint = e.Location;
+				Redraw_Schema();
+			}
 		}
 
+		// A medical term dragged from its list is written where it is dropped.
 		private void ImageKit1_DragDrop(object sender, DragEventArgs e)
 		{
+			if (!e.Data.GetDataPresent(typeof(string)) || rbtn_anno_off.Checked)
+			{
+				return;
+			}
+			Add_Text(ImageKit1.PointToClient(new Point(e.X, e.Y)), (string)e.Data.GetData(typeof(string)));
 		}
 
+		// Select mode chooses the object under the mouse (also for the right button's menu); the
+		// other modes start a new object there.
 		private void ImageKit1_MouseDown(object sender, MouseEventArgs e)
 		{
+			if (__SchemaImage == null || rbtn_anno_off.Checked)
+			{
+				return;
+			}
+			if (CurrentDrawMode == DrawMode.Select || e.Button == MouseButtons.Right)
+			{
+				__SelectedShape = Shape_At(e.Location);
+				__MovePoint = e.Location;
+				Redraw_Schema();
+				return;
+			}
+			if (e.Button == MouseButtons.Left)
+			{
+				__SelectedShape = null;
+				__DrawingShape = New_Shape(CurrentDrawMode, e.Location);
+			}
 		}
 
+		// Delete deletes the chosen object; Ctrl+Z takes back the last one drawn.
 		private void ImageKit1_KeyDown(object sender, KeyEventArgs e)
 		{
+			if (e.KeyCode == Keys.Delete)
+			{
+				context_item_delete_Click(sender, e);
+			}
+			else if (e.KeyCode == Keys.Z && e.Control)
+			{
+				btn_undo_annotation_Click(sender, e);
+			}
 		}
 
+		// The chosen object's place among the others (the last is drawn on top).
 		private void context_item_movefront_Click(object sender, EventArgs e)
 		{
+			Move_Shape_To(__Shapes.Count);
 		}
 
 		private void context_item_moveforwardone_Click(object sender, EventArgs e)
 		{
+			Move_Shape_To(__Shapes.IndexOf(__SelectedShape) + 1);
 		}
 
 		private void context_item_movebackone_Click(object sender, EventArgs e)
 		{
+			Move_Shape_To(__Shapes.IndexOf(__SelectedShape) - 1);
 		}
 
 		private void context_item_moveback_Click(object sender, EventArgs e)
 		{
+			Move_Shape_To(0);
 		}
 
+		// Every schema: the user's and the others.
 		private void btn_p1_category_all_Click(object sender, EventArgs e)
 		{
+			__UserSchemaOnly = false;
+			lbl_p1_msg_none_user.Visible = false;
+			Show_Thumbnails(0);
 		}
 
 		private void context_item_delete_Click(object sender, EventArgs e)
 		{
+			if (__SelectedShape == null)
+			{
+				return;
+			}
+			__Shapes.Remove(__SelectedShape);
+			__SelectedShape = null;
+			Redraw_Schema();
 		}
 
+		// A double click writes the term in the middle of the schema.
 		private void c1fg_med_term_MouseDoubleClick(object sender, MouseEventArgs e)
 		{
+			C1.Win.C1FlexGrid.C1FlexGrid p_grid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
+			if (p_grid.Row < p_grid.Rows.Fixed || __SchemaImage == null || rbtn_anno_off.Checked)
+			{
+				return;
+			}
+			string p_term = Conversions.ToString(p_grid[p_grid.Row, (string)global::g.kk.aecd()]);
+			Add_Text(new Point(__SchemaImage.Width / 2, __SchemaImage.Height / 2), p_term);
 		}
 
+		// The terms of a category: no piece reads the medical terms or fills their categories, so
+		// there is nothing to list.
 		private void cbbx_med_term_category_SelectedIndexChanged(object sender, EventArgs e)
 		{
 		}
 
+		// The schemas of one animal or kind: the list of the other schemas is read by no piece and
+		// its kind column is nowhere named, so these show nothing of their own.
 		private void btn_p1_category_dog_Click(object sender, EventArgs e)
 		{
 		}
@@ -1054,44 +1184,106 @@ namespace EvviZo
 		{
 		}
 
+		// The user's own schemas, with the note when there are none.
 		private void btn_p1_category_user_Click(object sender, EventArgs e)
 		{
+			__UserSchemaOnly = true;
+			lbl_p1_msg_none_user.Visible = __SchemaList_User.Rows.Count == 0;
+			Show_Thumbnails(0);
 		}
 
+		// The last object drawn is taken back.
 		private void btn_undo_annotation_Click(object sender, EventArgs e)
 		{
+			if (__Shapes.Count == 0)
+			{
+				return;
+			}
+			if (__SelectedShape == __Shapes[__Shapes.Count - 1])
+			{
+				__SelectedShape = null;
+			}
+			__Shapes.RemoveAt(__Shapes.Count - 1);
+			Redraw_Schema();
 		}
 
+		// The chosen text's words, in the schema's text dialog.
 		private void btn_textedit_Click(object sender, EventArgs e)
 		{
+			if (__SelectedShape == null || __SelectedShape.Mode != DrawMode.Text)
+			{
+				return;
+			}
+			using (DialogEkarteSchemaTextEdit p_dialog = new DialogEkarteSchemaTextEdit(__SelectedShape.Text))
+			{
+				if (p_dialog.ShowDialog(this) == DialogResult.OK && Operators.CompareString(p_dialog.result_value.Trim(), "", false) != 0)
+				{
+					__SelectedShape.Text = p_dialog.result_value;
+					Redraw_Schema();
+				}
+			}
 		}
 
+		// The chosen schema is drawn on, on the second page.
 		private void btn_p1_next_Click(object sender, EventArgs e)
 		{
+			if (CurrentPanel == null)
+			{
+				MessageBox.Show("シェーマを選択してください。", "シェーマ", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				return;
+			}
+			Show_Draw_Page();
 		}
 
+		// The font of the chosen text: a name not in the list, or a size that is no number, goes back
+		// to the default.
 		private void cbbx_fontname_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			Apply_Text_Font();
 		}
 
 		private void cbbx_fontname_Leave(object sender, EventArgs e)
 		{
+			if (cbbx_fontname.FindStringExact(cbbx_fontname.Text) < 0)
+			{
+				cbbx_fontname.Text = "";
+			}
+			Apply_Text_Font();
 		}
 
 		private void cbbx_fontsize_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			Apply_Text_Font();
 		}
 
 		private void cbbx_fontsize_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (!char.IsControl(e.KeyChar) && !char.IsDigit(e.KeyChar))
+			{
+				e.Handled = true;
+			}
 		}
 
 		private void cbbx_fontsize_Leave(object sender, EventArgs e)
 		{
+			if (!Information.IsNumeric(cbbx_fontsize.Text) || Conversions.ToInteger(cbbx_fontsize.Text) < 1)
+			{
+				cbbx_fontsize.Text = "9";
+			}
+			Apply_Text_Font();
 		}
 
+		// A schema kept before is drawn on straight away; a new one starts from the first thumbnail.
 		private void DialogEkarteSchemaAddEdit_Shown(object sender, EventArgs e)
 		{
+			if (__CurrentShema != null)
+			{
+				Show_Draw_Page();
+			}
+			else if (ControlList.Count > 0)
+			{
+				ControlList[0].Focus();
+			}
 		}
 
 		/// <summary>
@@ -1104,20 +1296,56 @@ namespace EvviZo
 			CurrentDrawMode = DrawMode.Select;
 			__AnnotationColor = Color.Red;
 			__VScrollBarValue = VSCROLLBAR_VALUE_DEFAULT;
+			cbbx_fontname.Items.Clear();
+			foreach (FontFamily p_family in FontFamily.Families)
+			{
+				cbbx_fontname.Items.Add(p_family.Name);
+			}
+			cbbx_fontsize.Items.Clear();
+			cbbx_fontsize.Items.AddRange(new object[] { "8", "9", "10", "11", "12", "14", "16", "18", "20", "24", "28", "36", "48", "72" });
+			cbbx_fontsize.Text = "9";
+			PictureBox p_picture = pbx_acute;
+			pnlarraow1_paint(ref p_picture, 20);
+			p_picture = pbx_normal;
+			pnlarraow1_paint(ref p_picture, 30);
+			p_picture = pbx_obtuse;
+			pnlarraow1_paint(ref p_picture, 45);
+			Select_ArrowAngle(pbx_normal);
+			Panel p_panel = pnl_linewidth3;
+			Add_pnl_linewidth_Click(ref p_panel);
+			rbtn_anno_on.Checked = true;
 			bw_load_user_schema();
 			Show_Thumbnails(0);
 			Check_User_Image_Count();
 		}
 
 		/// <summary>
-		/// Shows the chosen schema (its thumbnail's picture) on the drawing canvas.
+		/// Shows the schema on the drawing canvas with nothing drawn on it yet: the saved picture of a
+		/// schema kept before, else the chosen thumbnail's picture.
 		/// </summary>
 		private void Display_Schema()
 		{
-			if (CurrentPanel != null && CurrentPanel.PictureBox.BackgroundImage != null)
+			Image p_image = null;
+			string p_column = (string)global::g.kk.anhh();
+			if (__CurrentShema != null && __CurrentShema.Table.Columns.Contains(p_column) && __CurrentShema[p_column] is byte[])
 			{
-				ImageKit1.Image = (Image)CurrentPanel.PictureBox.BackgroundImage.Clone();
+				using (System.IO.MemoryStream p_stream = new System.IO.MemoryStream((byte[])__CurrentShema[p_column]))
+				{
+					p_image = new Bitmap(Image.FromStream(p_stream));
+				}
 			}
+			else if (CurrentPanel != null && CurrentPanel.PictureBox.BackgroundImage != null)
+			{
+				p_image = (Image)CurrentPanel.PictureBox.BackgroundImage.Clone();
+			}
+			if (p_image == null)
+			{
+				return;
+			}
+			__SchemaImage = p_image;
+			__Shapes.Clear();
+			__SelectedShape = null;
+			Redraw_Schema();
 		}
 
 		/// <summary>
@@ -1141,6 +1369,9 @@ namespace EvviZo
 			__SchemaList_User = p_table;
 		}
 
+		// The user category shows the user's own schemas alone.
+		private bool __UserSchemaOnly;
+
 		/// <summary>
 		/// One thumbnail per schema image (the images of the pet's own list, then of the whole
 		/// list), the given one selected.
@@ -1149,7 +1380,7 @@ namespace EvviZo
 		{
 			pnl_p1_thumbnail.Controls.Clear();
 			ControlList = new List<SchemaControl>();
-			foreach (DataTable p_table in new DataTable[] { __SchemaList_User, __SchemaList_All })
+			foreach (DataTable p_table in __UserSchemaOnly ? new DataTable[] { __SchemaList_User } : new DataTable[] { __SchemaList_User, __SchemaList_All })
 			{
 				foreach (DataRow p_row in p_table.Rows)
 				{
@@ -1166,6 +1397,8 @@ namespace EvviZo
 						}
 					}
 					SchemaControl p_control = new SchemaControl(Conversions.ToInteger(p_row[0]), p_image);
+					p_control.SelectThumb += pnl_thumbnail_Control_Click;
+					p_control.DoubleClickThumb += pnl_thumbnail_Control_DoubleClick;
 					p_control.Panel.Left = 2;
 					p_control.Panel.Top = checked(2 + ControlList.Count * (THUMB_PICTUREBOX_H + 8));
 					pnl_p1_thumbnail.Controls.Add(p_control.Panel);
