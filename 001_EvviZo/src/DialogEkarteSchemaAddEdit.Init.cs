@@ -1330,8 +1330,9 @@ namespace EvviZo
 			if (__CurrentShema != null && __CurrentShema.Table.Columns.Contains(p_column) && __CurrentShema[p_column] is byte[])
 			{
 				using (System.IO.MemoryStream p_stream = new System.IO.MemoryStream((byte[])__CurrentShema[p_column]))
+				using (Image p_saved = Image.FromStream(p_stream))
 				{
-					p_image = new Bitmap(Image.FromStream(p_stream));
+					p_image = new Bitmap(p_saved);
 				}
 			}
 			else if (CurrentPanel != null && CurrentPanel.PictureBox.BackgroundImage != null)

@@ -329,8 +329,9 @@ namespace EvviZo
 			try
 			{
 				using (System.IO.FileStream stream = new System.IO.FileStream(m_ImgFullFilename, System.IO.FileMode.Open, System.IO.FileAccess.Read))
+				using (System.Drawing.Image image = System.Drawing.Image.FromStream(stream))
 				{
-					pbx_img.Image = new System.Drawing.Bitmap(System.Drawing.Image.FromStream(stream));
+					pbx_img.Image = new System.Drawing.Bitmap(image);
 				}
 			}
 			catch (Exception)
