@@ -131,16 +131,80 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The pet's basic information, history and allergies as the karte shows them: a loaded record is
+		// edited, none is added (the karte passes no row then).
+		private const string COL_PET_ID = "pet_id";
+		private const string COL_BASIC_INFO = "basic_info";
+		private const string COL_ANAMNESIS = "anamnesis";
+		private const string COL_ALLERGY = "allergy";
+
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			if (SaveBasicInfo(false))
+			{
+				DialogResult = System.Windows.Forms.DialogResult.OK;
+			}
 		}
 
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			if (tbx_basic_info.Text.Trim() == "" && tbx_anamnesis.Text.Trim() == "" && tbx_allergy.Text.Trim() == "")
+			{
+				MessageBox.Show("基本情報・既往歴・アレルギーのいずれかを入力してください。", "基本情報の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				tbx_basic_info.Focus();
+				return;
+			}
+			if (SaveBasicInfo(true))
+			{
+				DialogResult = System.Windows.Forms.DialogResult.OK;
+			}
 		}
 
 		private void DialogEkarteBasicInfo_Load(object sender, EventArgs e)
 		{
+			btn_add.Visible = mycurDataRow == null;
+			btn_edit.Visible = mycurDataRow != null;
+			if (mycurDataRow != null)
+			{
+				tbx_basic_info.Text = Convert.ToString(mycurDataRow[COL_BASIC_INFO]);
+				tbx_anamnesis.Text = Convert.ToString(mycurDataRow[COL_ANAMNESIS]);
+				tbx_allergy.Text = Convert.ToString(mycurDataRow[COL_ALLERGY]);
+			}
+		}
+
+		// Adds or updates the pet's record with the texts and a new update time, which the karte
+		// compares before it opens the dialog again.
+		private bool SaveBasicInfo(bool add)
+		{
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					string updated = (string)global::g.kk.anxk();
+					if (add)
+					{
+						command.CommandText = "INSERT INTO " + global::w.ac.Z + " (" + COL_PET_ID + ", " + COL_BASIC_INFO + ", " + COL_ANAMNESIS + ", " + COL_ALLERGY + ", " + updated + ") VALUES (@pet_id, @basic_info, @anamnesis, @allergy, @updated)";
+					}
+					else
+					{
+						command.CommandText = "UPDATE " + global::w.ac.Z + " SET " + COL_BASIC_INFO + " = @basic_info, " + COL_ANAMNESIS + " = @anamnesis, " + COL_ALLERGY + " = @allergy, " + updated + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+					}
+					command.Parameters.AddWithValue("@pet_id", mycurPetNumId);
+					command.Parameters.AddWithValue("@basic_info", tbx_basic_info.Text);
+					command.Parameters.AddWithValue("@anamnesis", tbx_anamnesis.Text);
+					command.Parameters.AddWithValue("@allergy", tbx_allergy.Text);
+					command.Parameters.AddWithValue("@updated", DateAndTime.Now.ToString((string)global::g.kk.zfl()));
+					command.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("基本情報を保存できませんでした。" + ex.Message, "基本情報", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return false;
+			}
+			return true;
 		}
 	}
 }

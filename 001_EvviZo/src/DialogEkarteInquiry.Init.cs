@@ -111,20 +111,90 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The pet's inquiry (問診) as the karte shows it: a loaded record is edited, none is added (the
+		// karte passes no row then).
+		private const string COL_PET_ID = "pet_id";
+		private const string COL_INQUIRY = "inquiry";
+
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			if (SaveInquiry(false))
+			{
+				DialogResult = DialogResult.OK;
+			}
 		}
 
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			if (tbx_inquiry.Text.Trim() == "")
+			{
+				MessageBox.Show("問診を入力してください。", "問診の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				tbx_inquiry.Focus();
+				return;
+			}
+			if (SaveInquiry(true))
+			{
+				DialogResult = DialogResult.OK;
+			}
 		}
 
+		// A template chosen in the template dialog is shown in the inquiry box and kept on paste; on
+		// cancel the box gets its text back.
 		private void btn_template_Click(object sender, EventArgs e)
 		{
+			string before = tbx_inquiry.Text;
+			DialogEkarteInquiryTpl dialog = new DialogEkarteInquiryTpl(tbx_inquiry);
+			if (dialog.ShowDialog(this) == DialogResult.OK)
+			{
+				tbx_inquiry.Text = dialog.ResultText;
+			}
+			else
+			{
+				tbx_inquiry.Text = before;
+			}
 		}
 
 		private void DialogEkarteInquiry_Load(object sender, EventArgs e)
 		{
+			btn_add.Visible = inquiry_row == null;
+			btn_edit.Visible = inquiry_row != null;
+			if (inquiry_row != null)
+			{
+				tbx_inquiry.Text = Convert.ToString(inquiry_row[COL_INQUIRY]);
+			}
+		}
+
+		// Adds or updates the pet's inquiry with a new update time, which the karte compares before it
+		// opens the dialog again.
+		private bool SaveInquiry(bool add)
+		{
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					string updated = (string)global::g.kk.anxd();
+					if (add)
+					{
+						command.CommandText = "INSERT INTO " + global::w.ac.I + " (" + COL_PET_ID + ", " + COL_INQUIRY + ", " + updated + ") VALUES (@pet_id, @inquiry, @updated)";
+					}
+					else
+					{
+						command.CommandText = "UPDATE " + global::w.ac.I + " SET " + COL_INQUIRY + " = @inquiry, " + updated + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+					}
+					command.Parameters.AddWithValue("@pet_id", pet_id);
+					command.Parameters.AddWithValue("@inquiry", tbx_inquiry.Text);
+					command.Parameters.AddWithValue("@updated", DateAndTime.Now.ToString((string)global::g.kk.zfl()));
+					command.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("問診を保存できませんでした。" + ex.Message, "問診", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return false;
+			}
+			return true;
 		}
 	}
 }

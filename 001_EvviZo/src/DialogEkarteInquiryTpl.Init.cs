@@ -122,8 +122,14 @@ namespace EvviZo
 			}
 		}
 
+		// The first template is chosen once the dialog is up, when there is one (as the master's template
+		// dialog does), which shows its text.
 		private void DialogEkarteInquiryTpl_Shown(object sender, EventArgs e)
 		{
+			if (c1fg_title.Rows.Count > c1fg_title.Rows.Fixed)
+			{
+				c1fg_title.Row = c1fg_title.Rows.Fixed;
+			}
 		}
 
 		// One column of template titles below a header row.

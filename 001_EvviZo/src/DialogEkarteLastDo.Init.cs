@@ -77,6 +77,7 @@ namespace EvviZo
 			this.rbtn_new.Name = "rbtn_new";
 			this.rbtn_new.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_new.TabIndex = 6;
+			this.rbtn_new.Text = "置き換える";
 			this.rbtn_new.UseVisualStyleBackColor = true;
 			//
 			// rbtn_insert
@@ -85,6 +86,7 @@ namespace EvviZo
 			this.rbtn_insert.Name = "rbtn_insert";
 			this.rbtn_insert.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_insert.TabIndex = 7;
+			this.rbtn_insert.Text = "カーソル位置に挿入する";
 			this.rbtn_insert.UseVisualStyleBackColor = true;
 			//
 			// DialogEkarteLastDo
@@ -112,10 +114,45 @@ namespace EvviZo
 
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			InsertMode = rbtn_insert.Checked;
+			DialogResult = DialogResult.OK;
 		}
 
+		// Asks how the last entry of the box the mode names goes in: over the present text (the
+		// default), or inserted at the caret.
 		private void DialogEkarteLastDo_Load(object sender, EventArgs e)
 		{
+			string target;
+			switch (_dispMode)
+			{
+				case DispMode.Memo:
+					target = "メモ";
+					break;
+				case DispMode.Treat:
+					target = "処置";
+					break;
+				case DispMode.Prescription:
+					target = "処方";
+					break;
+				case DispMode.SOAP_Subject:
+					target = "S（主観）";
+					break;
+				case DispMode.SOAP_Objective:
+					target = "O（客観）";
+					break;
+				case DispMode.SOAP_Assessment:
+					target = "A（評価）";
+					break;
+				case DispMode.SOAP_Plan:
+					target = "P（計画）";
+					break;
+				default:
+					target = "SOAP";
+					break;
+			}
+			lbl_msg.Text = "前回の" + target + "を入力します。今の入力をどうしますか？";
+			rbtn_new.Checked = !InsertMode;
+			rbtn_insert.Checked = InsertMode;
 		}
 
 		// The item list asks after OK whether the last treatment replaces the entered one (UserCtrlEkarteItemList.cs:1288):

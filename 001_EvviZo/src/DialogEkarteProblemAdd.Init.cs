@@ -134,6 +134,8 @@ namespace EvviZo
 
 		private void DialogEkarteProblemAdd_Load(object sender, EventArgs e)
 		{
+			// The day the problem is added on, as the caller gives it.
+			lbl_problem_date.Text = m_problem_date;
 		}
 	}
 }

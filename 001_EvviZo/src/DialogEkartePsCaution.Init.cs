@@ -99,16 +99,74 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The pet's prescription caution as the karte shows it (its text is the karte's tooltip): a loaded
+		// record is edited, none is added (the karte passes no row then).
+		private const string COL_PET_ID = "pet_id";
+
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			if (tbx_ps_caution.Text.Trim() == "")
+			{
+				MessageBox.Show("処方の注意を入力してください。", "処方の注意の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				tbx_ps_caution.Focus();
+				return;
+			}
+			if (SavePsCaution(true))
+			{
+				DialogResult = System.Windows.Forms.DialogResult.OK;
+			}
 		}
 
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			if (SavePsCaution(false))
+			{
+				DialogResult = System.Windows.Forms.DialogResult.OK;
+			}
 		}
 
 		private void DialogEkartePsCaution_Load(object sender, EventArgs e)
 		{
+			btn_add.Visible = m_row == null;
+			btn_edit.Visible = m_row != null;
+			if (m_row != null)
+			{
+				tbx_ps_caution.Text = Convert.ToString(m_row[(string)global::g.kk.ancn()]);
+			}
+		}
+
+		// Adds or updates the pet's caution with a new update time, which the karte compares before it
+		// opens the dialog again.
+		private bool SavePsCaution(bool add)
+		{
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					string caution = (string)global::g.kk.ancn();
+					string updated = (string)global::g.kk.ancr();
+					if (add)
+					{
+						command.CommandText = "INSERT INTO " + global::w.ac.P + " (" + COL_PET_ID + ", " + caution + ", " + updated + ") VALUES (@pet_id, @caution, @updated)";
+					}
+					else
+					{
+						command.CommandText = "UPDATE " + global::w.ac.P + " SET " + caution + " = @caution, " + updated + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+					}
+					command.Parameters.AddWithValue("@pet_id", m_pet_id);
+					command.Parameters.AddWithValue("@caution", tbx_ps_caution.Text);
+					command.Parameters.AddWithValue("@updated", DateAndTime.Now.ToString((string)global::g.kk.zfl()));
+					command.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("処方の注意を保存できませんでした。" + ex.Message, "処方の注意", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return false;
+			}
+			return true;
 		}
 	}
 }

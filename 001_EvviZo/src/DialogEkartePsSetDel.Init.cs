@@ -119,24 +119,101 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The pet's prescription sets 1-3 as the treatment dialog read them (its set table): the checked
+		// ones are deleted with their items.
+		private const string COL_PET_ID = "pet_id";
+		private const string COL_SET_NO = "set_no";
+		private const string COL_PS_SET_ID = "ps_set_id";
+
 		private void cbx_ps_set2_CheckedChanged(object sender, EventArgs e)
 		{
+			UpdateOkButton();
 		}
 
 		private void cbx_ps_set3_CheckedChanged(object sender, EventArgs e)
 		{
+			UpdateOkButton();
 		}
 
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			List<int> set_nos = new List<int>();
+			CheckBox[] boxes = { cbx_ps_set1, cbx_ps_set2, cbx_ps_set3 };
+			for (int i = 0; i < boxes.Length; i++)
+			{
+				if (boxes[i].Checked)
+				{
+					set_nos.Add(i + 1);
+				}
+			}
+			if (m_dt_ps_set == null || m_dt_ps_set.Rows.Count == 0)
+			{
+				MessageBox.Show("削除する処方セットが登録されていません。", "処方セットの削除", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			if (MessageBox.Show("選択した処方セットを削除しますか？", "処方セットの削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+			{
+				return;
+			}
+			try
+			{
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
+					command.Transaction = connection.BeginTransaction();
+					command.Parameters.AddWithValue("@pet_id", m_dt_ps_set.Rows[0][COL_PET_ID]);
+					System.Data.SqlClient.SqlParameter set_no = command.Parameters.Add("@set_no", SqlDbType.Int);
+					foreach (int no in set_nos)
+					{
+						set_no.Value = no;
+						command.CommandText = "DELETE FROM " + global::w.ac.i + " WHERE " + COL_PS_SET_ID + " IN (SELECT " + COL_PS_SET_ID + " FROM " + global::w.ac.ob + " WHERE " + COL_PET_ID + " = @pet_id AND " + COL_SET_NO + " = @set_no)";
+						command.ExecuteNonQuery();
+						command.CommandText = "DELETE FROM " + global::w.ac.ob + " WHERE " + COL_PET_ID + " = @pet_id AND " + COL_SET_NO + " = @set_no";
+						command.ExecuteNonQuery();
+					}
+					command.Transaction.Commit();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("処方セットを削除できませんでした。" + ex.Message, "処方セットの削除", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			DialogResult = System.Windows.Forms.DialogResult.OK;
 		}
 
 		private void cbx_ps_set1_CheckedChanged(object sender, EventArgs e)
 		{
+			UpdateOkButton();
 		}
 
+		// Each box shows its set's name as the treatment dialog names it; OK waits for a checked set.
 		private void DialogEkartePsSetDel_Load(object sender, EventArgs e)
 		{
+			CheckBox[] boxes = { cbx_ps_set1, cbx_ps_set2, cbx_ps_set3 };
+			for (int i = 0; i < boxes.Length; i++)
+			{
+				string name = "処方セット" + Conversions.ToString(i + 1);
+				try
+				{
+					DataRow[] rows = m_dt_ps_set.Select((string)global::g.kk.ypc() + Conversions.ToString(i + 1));
+					if (rows.Length > 0)
+					{
+						name = Conversions.ToString(rows[0][(string)global::g.kk.yqd()]);
+					}
+				}
+				catch (Exception)
+				{
+				}
+				boxes[i].Text = name;
+			}
+			UpdateOkButton();
+		}
+
+		private void UpdateOkButton()
+		{
+			btn_ok.Enabled = cbx_ps_set1.Checked || cbx_ps_set2.Checked || cbx_ps_set3.Checked;
 		}
 	}
 }

@@ -246,13 +246,13 @@ namespace EvviZo
 			//
 			this.pnl_admin_method.Location = new System.Drawing.Point(344, 344);
 			this.pnl_admin_method.Name = "pnl_admin_method";
-			this.pnl_admin_method.Size = new System.Drawing.Size(200, 120);
+			this.pnl_admin_method.Size = new System.Drawing.Size(384, 84);
 			//
 			// pnl_admin_count
 			//
 			this.pnl_admin_count.Location = new System.Drawing.Point(550, 344);
 			this.pnl_admin_count.Name = "pnl_admin_count";
-			this.pnl_admin_count.Size = new System.Drawing.Size(200, 120);
+			this.pnl_admin_count.Size = new System.Drawing.Size(384, 84);
 			//
 			// updown_dose_days
 			//
@@ -270,66 +270,74 @@ namespace EvviZo
 			//
 			// rbtn_admin_IM
 			//
-			this.rbtn_admin_IM.Location = new System.Drawing.Point(12, 470);
+			this.rbtn_admin_IM.Location = new System.Drawing.Point(132, 6);
 			this.rbtn_admin_IM.Name = "rbtn_admin_IM";
 			this.rbtn_admin_IM.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IM.TabIndex = 16;
+			this.rbtn_admin_IM.Text = "筋注";
 			this.rbtn_admin_IM.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_PO
 			//
-			this.rbtn_admin_PO.Location = new System.Drawing.Point(138, 470);
+			this.rbtn_admin_PO.Location = new System.Drawing.Point(6, 6);
 			this.rbtn_admin_PO.Name = "rbtn_admin_PO";
 			this.rbtn_admin_PO.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_PO.TabIndex = 17;
+			this.rbtn_admin_PO.Text = "経口";
 			this.rbtn_admin_PO.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IV
 			//
-			this.rbtn_admin_IV.Location = new System.Drawing.Point(264, 470);
+			this.rbtn_admin_IV.Location = new System.Drawing.Point(258, 6);
 			this.rbtn_admin_IV.Name = "rbtn_admin_IV";
 			this.rbtn_admin_IV.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IV.TabIndex = 18;
+			this.rbtn_admin_IV.Text = "静注";
 			this.rbtn_admin_IV.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SC
 			//
-			this.rbtn_admin_SC.Location = new System.Drawing.Point(390, 470);
+			this.rbtn_admin_SC.Location = new System.Drawing.Point(6, 32);
 			this.rbtn_admin_SC.Name = "rbtn_admin_SC";
 			this.rbtn_admin_SC.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SC.TabIndex = 19;
+			this.rbtn_admin_SC.Text = "皮下注";
 			this.rbtn_admin_SC.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_QID
 			//
-			this.rbtn_admin_QID.Location = new System.Drawing.Point(516, 470);
+			this.rbtn_admin_QID.Location = new System.Drawing.Point(6, 32);
 			this.rbtn_admin_QID.Name = "rbtn_admin_QID";
 			this.rbtn_admin_QID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_QID.TabIndex = 20;
+			this.rbtn_admin_QID.Text = "1日4回";
 			this.rbtn_admin_QID.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SID
 			//
-			this.rbtn_admin_SID.Location = new System.Drawing.Point(642, 470);
+			this.rbtn_admin_SID.Location = new System.Drawing.Point(6, 6);
 			this.rbtn_admin_SID.Name = "rbtn_admin_SID";
 			this.rbtn_admin_SID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SID.TabIndex = 21;
+			this.rbtn_admin_SID.Text = "1日1回";
 			this.rbtn_admin_SID.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_TID
 			//
-			this.rbtn_admin_TID.Location = new System.Drawing.Point(12, 496);
+			this.rbtn_admin_TID.Location = new System.Drawing.Point(258, 6);
 			this.rbtn_admin_TID.Name = "rbtn_admin_TID";
 			this.rbtn_admin_TID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_TID.TabIndex = 22;
+			this.rbtn_admin_TID.Text = "1日3回";
 			this.rbtn_admin_TID.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_BID
 			//
-			this.rbtn_admin_BID.Location = new System.Drawing.Point(138, 496);
+			this.rbtn_admin_BID.Location = new System.Drawing.Point(132, 6);
 			this.rbtn_admin_BID.Name = "rbtn_admin_BID";
 			this.rbtn_admin_BID.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_BID.TabIndex = 23;
+			this.rbtn_admin_BID.Text = "1日2回";
 			this.rbtn_admin_BID.UseVisualStyleBackColor = true;
 			//
 			// Label1
@@ -354,54 +362,60 @@ namespace EvviZo
 			//
 			this.pnl_amount_unit.Location = new System.Drawing.Point(12, 622);
 			this.pnl_amount_unit.Name = "pnl_amount_unit";
-			this.pnl_amount_unit.Size = new System.Drawing.Size(200, 120);
+			this.pnl_amount_unit.Size = new System.Drawing.Size(384, 84);
 			//
 			// rbtn_unit_packet
 			//
-			this.rbtn_unit_packet.Location = new System.Drawing.Point(218, 622);
+			this.rbtn_unit_packet.Location = new System.Drawing.Point(6, 32);
 			this.rbtn_unit_packet.Name = "rbtn_unit_packet";
 			this.rbtn_unit_packet.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_packet.TabIndex = 28;
+			this.rbtn_unit_packet.Text = "包";
 			this.rbtn_unit_packet.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_TANNI
 			//
-			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(344, 622);
+			this.rbtn_unit_TANNI.Location = new System.Drawing.Point(258, 32);
 			this.rbtn_unit_TANNI.Name = "rbtn_unit_TANNI";
 			this.rbtn_unit_TANNI.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_TANNI.TabIndex = 29;
+			this.rbtn_unit_TANNI.Text = "単位";
 			this.rbtn_unit_TANNI.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_count
 			//
-			this.rbtn_unit_count.Location = new System.Drawing.Point(470, 622);
+			this.rbtn_unit_count.Location = new System.Drawing.Point(132, 32);
 			this.rbtn_unit_count.Name = "rbtn_unit_count";
 			this.rbtn_unit_count.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_count.TabIndex = 30;
+			this.rbtn_unit_count.Text = "個";
 			this.rbtn_unit_count.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_mg
 			//
-			this.rbtn_unit_mg.Location = new System.Drawing.Point(596, 622);
+			this.rbtn_unit_mg.Location = new System.Drawing.Point(6, 6);
 			this.rbtn_unit_mg.Name = "rbtn_unit_mg";
 			this.rbtn_unit_mg.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_mg.TabIndex = 31;
+			this.rbtn_unit_mg.Text = "mg";
 			this.rbtn_unit_mg.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_ml
 			//
-			this.rbtn_unit_ml.Location = new System.Drawing.Point(12, 748);
+			this.rbtn_unit_ml.Location = new System.Drawing.Point(132, 6);
 			this.rbtn_unit_ml.Name = "rbtn_unit_ml";
 			this.rbtn_unit_ml.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_ml.TabIndex = 32;
+			this.rbtn_unit_ml.Text = "ml";
 			this.rbtn_unit_ml.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_One
 			//
-			this.rbtn_admin_One.Location = new System.Drawing.Point(138, 748);
+			this.rbtn_admin_One.Location = new System.Drawing.Point(258, 32);
 			this.rbtn_admin_One.Name = "rbtn_admin_One";
 			this.rbtn_admin_One.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_One.TabIndex = 33;
+			this.rbtn_admin_One.Text = "1回のみ";
 			this.rbtn_admin_One.UseVisualStyleBackColor = true;
 			//
 			// pnl_ps_input
@@ -452,6 +466,7 @@ namespace EvviZo
 			this.btn_all.Name = "btn_all";
 			this.btn_all.Size = new System.Drawing.Size(88, 28);
 			this.btn_all.TabIndex = 40;
+			this.btn_all.Text = "すべて";
 			this.btn_all.UseVisualStyleBackColor = true;
 			//
 			// Label7
@@ -542,6 +557,7 @@ namespace EvviZo
 			this.btn_detail.Name = "btn_detail";
 			this.btn_detail.Size = new System.Drawing.Size(88, 28);
 			this.btn_detail.TabIndex = 54;
+			this.btn_detail.Text = "詳細";
 			this.btn_detail.UseVisualStyleBackColor = true;
 			//
 			// Label8
@@ -565,23 +581,25 @@ namespace EvviZo
 			//
 			// rbtn_unit_drop
 			//
-			this.rbtn_unit_drop.Location = new System.Drawing.Point(384, 1366);
+			this.rbtn_unit_drop.Location = new System.Drawing.Point(6, 58);
 			this.rbtn_unit_drop.Name = "rbtn_unit_drop";
 			this.rbtn_unit_drop.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_drop.TabIndex = 58;
+			this.rbtn_unit_drop.Text = "滴";
 			this.rbtn_unit_drop.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_tablet
 			//
-			this.rbtn_unit_tablet.Location = new System.Drawing.Point(510, 1366);
+			this.rbtn_unit_tablet.Location = new System.Drawing.Point(258, 6);
 			this.rbtn_unit_tablet.Name = "rbtn_unit_tablet";
 			this.rbtn_unit_tablet.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_tablet.TabIndex = 59;
+			this.rbtn_unit_tablet.Text = "錠";
 			this.rbtn_unit_tablet.UseVisualStyleBackColor = true;
 			//
 			// btn_admin_user_count_week
 			//
-			this.btn_admin_user_count_week.Location = new System.Drawing.Point(636, 1366);
+			this.btn_admin_user_count_week.Location = new System.Drawing.Point(258, 58);
 			this.btn_admin_user_count_week.Name = "btn_admin_user_count_week";
 			this.btn_admin_user_count_week.Size = new System.Drawing.Size(88, 28);
 			this.btn_admin_user_count_week.TabIndex = 60;
@@ -589,54 +607,59 @@ namespace EvviZo
 			//
 			// rbtn_admin_ear
 			//
-			this.rbtn_admin_ear.Location = new System.Drawing.Point(12, 1492);
+			this.rbtn_admin_ear.Location = new System.Drawing.Point(258, 32);
 			this.rbtn_admin_ear.Name = "rbtn_admin_ear";
 			this.rbtn_admin_ear.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_ear.TabIndex = 61;
+			this.rbtn_admin_ear.Text = "点耳";
 			this.rbtn_admin_ear.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_nose
 			//
-			this.rbtn_admin_nose.Location = new System.Drawing.Point(138, 1492);
+			this.rbtn_admin_nose.Location = new System.Drawing.Point(6, 58);
 			this.rbtn_admin_nose.Name = "rbtn_admin_nose";
 			this.rbtn_admin_nose.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_nose.TabIndex = 62;
+			this.rbtn_admin_nose.Text = "点鼻";
 			this.rbtn_admin_nose.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_eye
 			//
-			this.rbtn_admin_eye.Location = new System.Drawing.Point(264, 1492);
+			this.rbtn_admin_eye.Location = new System.Drawing.Point(132, 32);
 			this.rbtn_admin_eye.Name = "rbtn_admin_eye";
 			this.rbtn_admin_eye.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_eye.TabIndex = 63;
+			this.rbtn_admin_eye.Text = "点眼";
 			this.rbtn_admin_eye.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_user
 			//
-			this.rbtn_unit_user.Location = new System.Drawing.Point(390, 1492);
+			this.rbtn_unit_user.Location = new System.Drawing.Point(132, 58);
 			this.rbtn_unit_user.Name = "rbtn_unit_user";
 			this.rbtn_unit_user.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_user.TabIndex = 64;
+			this.rbtn_unit_user.Text = "その他";
 			this.rbtn_unit_user.UseVisualStyleBackColor = true;
 			//
 			// tbx_admin_user_count
 			//
-			this.tbx_admin_user_count.Location = new System.Drawing.Point(516, 1492);
+			this.tbx_admin_user_count.Location = new System.Drawing.Point(132, 58);
 			this.tbx_admin_user_count.Name = "tbx_admin_user_count";
 			this.tbx_admin_user_count.Size = new System.Drawing.Size(160, 23);
 			this.tbx_admin_user_count.TabIndex = 65;
 			//
 			// rbtn_admin_user_count
 			//
-			this.rbtn_admin_user_count.Location = new System.Drawing.Point(12, 1521);
+			this.rbtn_admin_user_count.Location = new System.Drawing.Point(6, 58);
 			this.rbtn_admin_user_count.Name = "rbtn_admin_user_count";
 			this.rbtn_admin_user_count.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_user_count.TabIndex = 66;
+			this.rbtn_admin_user_count.Text = "その他";
 			this.rbtn_admin_user_count.UseVisualStyleBackColor = true;
 			//
 			// tbx_unit_user
 			//
-			this.tbx_unit_user.Location = new System.Drawing.Point(138, 1521);
+			this.tbx_unit_user.Location = new System.Drawing.Point(258, 58);
 			this.tbx_unit_user.Name = "tbx_unit_user";
 			this.tbx_unit_user.Size = new System.Drawing.Size(160, 23);
 			this.tbx_unit_user.TabIndex = 67;
@@ -649,10 +672,11 @@ namespace EvviZo
 			//
 			// rbtn_admin_EOD
 			//
-			this.rbtn_admin_EOD.Location = new System.Drawing.Point(410, 1521);
+			this.rbtn_admin_EOD.Location = new System.Drawing.Point(132, 32);
 			this.rbtn_admin_EOD.Name = "rbtn_admin_EOD";
 			this.rbtn_admin_EOD.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_EOD.TabIndex = 69;
+			this.rbtn_admin_EOD.Text = "隔日";
 			this.rbtn_admin_EOD.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set3
@@ -661,6 +685,7 @@ namespace EvviZo
 			this.btn_ps_set3.Name = "btn_ps_set3";
 			this.btn_ps_set3.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set3.TabIndex = 70;
+			this.btn_ps_set3.Text = "セット3";
 			this.btn_ps_set3.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set2
@@ -669,6 +694,7 @@ namespace EvviZo
 			this.btn_ps_set2.Name = "btn_ps_set2";
 			this.btn_ps_set2.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set2.TabIndex = 71;
+			this.btn_ps_set2.Text = "セット2";
 			this.btn_ps_set2.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set1
@@ -677,6 +703,7 @@ namespace EvviZo
 			this.btn_ps_set1.Name = "btn_ps_set1";
 			this.btn_ps_set1.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set1.TabIndex = 72;
+			this.btn_ps_set1.Text = "セット1";
 			this.btn_ps_set1.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set1_add
@@ -685,6 +712,7 @@ namespace EvviZo
 			this.btn_ps_set1_add.Name = "btn_ps_set1_add";
 			this.btn_ps_set1_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set1_add.TabIndex = 73;
+			this.btn_ps_set1_add.Text = "登録";
 			this.btn_ps_set1_add.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set3_add
@@ -693,6 +721,7 @@ namespace EvviZo
 			this.btn_ps_set3_add.Name = "btn_ps_set3_add";
 			this.btn_ps_set3_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set3_add.TabIndex = 74;
+			this.btn_ps_set3_add.Text = "登録";
 			this.btn_ps_set3_add.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set2_add
@@ -701,19 +730,21 @@ namespace EvviZo
 			this.btn_ps_set2_add.Name = "btn_ps_set2_add";
 			this.btn_ps_set2_add.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set2_add.TabIndex = 75;
+			this.btn_ps_set2_add.Text = "登録";
 			this.btn_ps_set2_add.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_user_method
 			//
-			this.rbtn_admin_user_method.Location = new System.Drawing.Point(388, 1555);
+			this.rbtn_admin_user_method.Location = new System.Drawing.Point(132, 58);
 			this.rbtn_admin_user_method.Name = "rbtn_admin_user_method";
 			this.rbtn_admin_user_method.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_user_method.TabIndex = 76;
+			this.rbtn_admin_user_method.Text = "その他";
 			this.rbtn_admin_user_method.UseVisualStyleBackColor = true;
 			//
 			// cbbx_admin_user_method
 			//
-			this.cbbx_admin_user_method.Location = new System.Drawing.Point(514, 1555);
+			this.cbbx_admin_user_method.Location = new System.Drawing.Point(258, 58);
 			this.cbbx_admin_user_method.Name = "cbbx_admin_user_method";
 			this.cbbx_admin_user_method.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_admin_user_method.TabIndex = 77;
@@ -730,6 +761,7 @@ namespace EvviZo
 			this.btn_ps_last_do.Name = "btn_ps_last_do";
 			this.btn_ps_last_do.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_last_do.TabIndex = 79;
+			this.btn_ps_last_do.Text = "前回処方";
 			this.btn_ps_last_do.UseVisualStyleBackColor = true;
 			//
 			// tbx_comment
@@ -874,6 +906,7 @@ namespace EvviZo
 			this.btn_treat_last_do.Name = "btn_treat_last_do";
 			this.btn_treat_last_do.Size = new System.Drawing.Size(88, 28);
 			this.btn_treat_last_do.TabIndex = 102;
+			this.btn_treat_last_do.Text = "前回処置";
 			this.btn_treat_last_do.UseVisualStyleBackColor = true;
 			//
 			// btn_treat_undo
@@ -882,6 +915,7 @@ namespace EvviZo
 			this.btn_treat_undo.Name = "btn_treat_undo";
 			this.btn_treat_undo.Size = new System.Drawing.Size(88, 28);
 			this.btn_treat_undo.TabIndex = 103;
+			this.btn_treat_undo.Text = "元に戻す";
 			this.btn_treat_undo.UseVisualStyleBackColor = true;
 			//
 			// Label14
@@ -960,6 +994,33 @@ namespace EvviZo
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(820, 2643);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_mg);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_ml);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_tablet);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_packet);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_count);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_TANNI);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_drop);
+			this.pnl_amount_unit.Controls.Add(this.rbtn_unit_user);
+			this.pnl_amount_unit.Controls.Add(this.tbx_unit_user);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_PO);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IM);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_IV);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_SC);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_eye);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_ear);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_nose);
+			this.pnl_admin_method.Controls.Add(this.rbtn_admin_user_method);
+			this.pnl_admin_method.Controls.Add(this.cbbx_admin_user_method);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_SID);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_BID);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_TID);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_QID);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_EOD);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_One);
+			this.pnl_admin_count.Controls.Add(this.rbtn_admin_user_count);
+			this.pnl_admin_count.Controls.Add(this.tbx_admin_user_count);
+			this.pnl_admin_count.Controls.Add(this.btn_admin_user_count_week);
 			this.Controls.Add(this.Label16);
 			this.Controls.Add(this.Label15);
 			this.Controls.Add(this.pnl_dose);
@@ -984,26 +1045,13 @@ namespace EvviZo
 			this.Controls.Add(this.tbx_comment);
 			this.Controls.Add(this.btn_ps_last_do);
 			this.Controls.Add(this.pnl_ps_set);
-			this.Controls.Add(this.cbbx_admin_user_method);
-			this.Controls.Add(this.rbtn_admin_user_method);
 			this.Controls.Add(this.btn_ps_set2_add);
 			this.Controls.Add(this.btn_ps_set3_add);
 			this.Controls.Add(this.btn_ps_set1_add);
 			this.Controls.Add(this.btn_ps_set1);
 			this.Controls.Add(this.btn_ps_set2);
 			this.Controls.Add(this.btn_ps_set3);
-			this.Controls.Add(this.rbtn_admin_EOD);
 			this.Controls.Add(this.Label11);
-			this.Controls.Add(this.tbx_unit_user);
-			this.Controls.Add(this.rbtn_admin_user_count);
-			this.Controls.Add(this.tbx_admin_user_count);
-			this.Controls.Add(this.rbtn_unit_user);
-			this.Controls.Add(this.rbtn_admin_eye);
-			this.Controls.Add(this.rbtn_admin_nose);
-			this.Controls.Add(this.rbtn_admin_ear);
-			this.Controls.Add(this.btn_admin_user_count_week);
-			this.Controls.Add(this.rbtn_unit_tablet);
-			this.Controls.Add(this.rbtn_unit_drop);
 			this.Controls.Add(this.cbbx_amount2);
 			this.Controls.Add(this.pnl_medical_detail);
 			this.Controls.Add(this.Label8);
@@ -1028,24 +1076,10 @@ namespace EvviZo
 			this.Controls.Add(this.c1fg_prescription_list);
 			this.Controls.Add(this.btn_add);
 			this.Controls.Add(this.pnl_ps_input);
-			this.Controls.Add(this.rbtn_admin_One);
-			this.Controls.Add(this.rbtn_unit_ml);
-			this.Controls.Add(this.rbtn_unit_mg);
-			this.Controls.Add(this.rbtn_unit_count);
-			this.Controls.Add(this.rbtn_unit_TANNI);
-			this.Controls.Add(this.rbtn_unit_packet);
 			this.Controls.Add(this.pnl_amount_unit);
 			this.Controls.Add(this.pnl_dose0);
 			this.Controls.Add(this.Label2);
 			this.Controls.Add(this.Label1);
-			this.Controls.Add(this.rbtn_admin_BID);
-			this.Controls.Add(this.rbtn_admin_TID);
-			this.Controls.Add(this.rbtn_admin_SID);
-			this.Controls.Add(this.rbtn_admin_QID);
-			this.Controls.Add(this.rbtn_admin_SC);
-			this.Controls.Add(this.rbtn_admin_IV);
-			this.Controls.Add(this.rbtn_admin_PO);
-			this.Controls.Add(this.rbtn_admin_IM);
 			this.Controls.Add(this.pnl_admin_count);
 			this.Controls.Add(this.pnl_admin_method);
 			this.Controls.Add(this.tbx_amount1);
@@ -1089,152 +1123,423 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// The chosen item takes the input in its place.
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			DataRow[] items = PsItems();
+			if (m_edit_index < 0 || m_edit_index >= items.Length || !CheckPsInput())
+			{
+				return;
+			}
+			StorePsInput(items[m_edit_index]);
+			ClearPsInput();
+			SetInputMode(0);
+			RefreshPsList();
 		}
 
+		// The chosen medicine's page of the medicine database.
 		private void btn_detail_Click(object sender, EventArgs e)
 		{
+			if (m_dr_selected == null)
+			{
+				MessageBox.Show("薬品を選択してください。", "薬品の詳細", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			new DialogEkarteMedicalDB_Web(Conversions.ToString(m_dr_selected[KarteText.ColDbNo])).ShowDialog(this);
 		}
 
 		private void cbbx_amount2_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				rbtn_unit_tablet.Focus();
+			}
 		}
 
+		// The times given are counted a week (週…回).
 		private void btn_admin_user_count_week_Click(object sender, EventArgs e)
 		{
+			rbtn_admin_user_count.Checked = true;
+			if (!tbx_admin_user_count.Text.StartsWith("週"))
+			{
+				tbx_admin_user_count.Text = "週" + tbx_admin_user_count.Text;
+			}
+			tbx_admin_user_count.Focus();
+			tbx_admin_user_count.SelectionStart = tbx_admin_user_count.Text.Length;
 		}
 
 		private void rbtn_unit_user_Click(object sender, EventArgs e)
 		{
+			tbx_unit_user.Focus();
 		}
 
 		private void rbtn_User_CheckedChanged(object sender, EventArgs e)
 		{
+			tbx_unit_user.Enabled = rbtn_unit_user.Checked;
 		}
 
+		// The times given entered by hand: its whole text is taken to be typed over.
 		private void tbx_admin_user_count_MouseUp(object sender, MouseEventArgs e)
 		{
+			tbx_admin_user_count.SelectAll();
 		}
 
+		// Clicking the box chooses "other" for the times given.
 		private void tbx_admin_user_count_MouseDown(object sender, MouseEventArgs e)
 		{
+			rbtn_admin_user_count.Checked = true;
 		}
 
 		private void rbtn_admin_user_count_Click(object sender, EventArgs e)
 		{
+			tbx_admin_user_count.Focus();
 		}
 
 		private void rbtn_admin_user_count_CheckedChanged(object sender, EventArgs e)
 		{
+			btn_admin_user_count_week.Enabled = rbtn_admin_user_count.Checked;
 		}
 
+		// The medicine chosen in the list (its row), with its efficacy.
 		private void c1fg_RyoukinLs_SelChange(object sender, EventArgs e)
 		{
+			C1FlexGrid grid = (C1FlexGrid)sender;
+			m_dr_selected = grid.Row >= grid.Rows.Fixed && grid.Row < grid.Rows.Count ? grid.Rows[grid.Row].UserData as DataRow : null;
+			lbl_efficacy.Text = m_dr_selected != null && m_dr_selected.Table.Columns.Contains(global::w.ac.MEDICINE_EFFICACY) ? Conversions.ToString(m_dr_selected[global::w.ac.MEDICINE_EFFICACY]) : "";
 		}
 
+		// The double-clicked medicine is taken into the input; its amount is entered next.
 		private void c1fg_medicine_list_DoubleClick(object sender, EventArgs e)
 		{
+			C1FlexGrid grid = (C1FlexGrid)sender;
+			int col_name = grid.Cols.IndexOf((string)global::g.kk.yru());
+			if (m_dr_selected == null || col_name < 0)
+			{
+				return;
+			}
+			tbx_name.Text = Conversions.ToString(grid[grid.Row, col_name]);
+			tbx_amount1.Focus();
 		}
 
 		private void c1fg_medicine_list_Leave(object sender, EventArgs e)
 		{
+			tbx_name.BackColor = SystemColors.Window;
 		}
 
+		// The name box the medicine goes into is marked while the list is in use.
 		private void c1fg_medicine_list_Enter(object sender, EventArgs e)
 		{
+			tbx_name.BackColor = Color.LemonChiffon;
 		}
 
 		private void btn_ps_set3_Click(object sender, EventArgs e)
 		{
+			AddPsSet(3);
 		}
 
 		private void btn_ps_set2_Click(object sender, EventArgs e)
 		{
+			AddPsSet(2);
 		}
 
 		private void btn_ps_set1_Click(object sender, EventArgs e)
 		{
+			AddPsSet(1);
 		}
 
 		private void rbtn_admin_user_method_CheckedChanged(object sender, EventArgs e)
 		{
+			cbbx_admin_user_method.Enabled = rbtn_admin_user_method.Checked;
 		}
 
 		private void rbtn_admin_user_method_Click(object sender, EventArgs e)
 		{
+			cbbx_admin_user_method.Focus();
 		}
 
+		// The pet's last prescription before this day (m_dtLastPs), over the present items or after them.
 		private void btn_ps_last_do_Click(object sender, EventArgs e)
 		{
+			m_dtLastPs = new DataTable();
+			try
+			{
+				using (SqlConnection sql_con = new SqlConnection(global::w.ac.Q))
+				{
+					sql_con.Open();
+					SqlCommand sql_cmd = sql_con.CreateCommand();
+					sql_cmd.CommandText = "SELECT * FROM " + global::w.ac.o + " WHERE " + COL_HISTORY_ID + " = (SELECT TOP 1 p." + COL_HISTORY_ID + " FROM " + global::w.ac.o + " AS p" + KarteText.SqlInnerJoin + global::w.ac.TBL_CONSULT_HISTORY + " AS h ON p." + COL_HISTORY_ID + " = h." + COL_HISTORY_ID + " WHERE h.pet_id = @pet_id AND h.consult_date < @consult_date ORDER BY h.consult_date DESC)";
+					sql_cmd.Parameters.AddWithValue("@pet_id", m_ConsultBasicForm.w);
+					sql_cmd.Parameters.AddWithValue("@consult_date", m_PetID);
+					m_dtLastPs.Load(sql_cmd.ExecuteReader());
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("前回の処方を読み込めませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			if (m_dtLastPs.Rows.Count == 0)
+			{
+				MessageBox.Show("前回の処方はありません。", "前回処方", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				return;
+			}
+			if (PsItems().Length > 0)
+			{
+				DialogEkarteLastDo dlg = new DialogEkarteLastDo(DialogEkarteLastDo.DispMode.Prescription);
+				if (dlg.ShowDialog(this) != DialogResult.OK)
+				{
+					return;
+				}
+				if (dlg.IsOverwrite)
+				{
+					foreach (DataRow dr in PsItems())
+					{
+						dr.Delete();
+					}
+				}
+			}
+			AddPsRows(m_dtLastPs.Select(null, (string)global::g.kk.anrh()));
 		}
 
+		// Enter in the comment ends the item: on to its add (or edit) button.
 		private void tbx_comment_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				(m_edit_mode ? btn_edit : btn_add).Focus();
+			}
 		}
 
+		// The account page's control is made when the page is first opened; its account is then saved with
+		// the treatment.
 		private void C1DockingTab1_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
+			if (e.NewIndex < 0 || C1DockingTab1.Tabs[e.NewIndex] != C1DockingTabPage3 || m_EkarteAccount != null)
+			{
+				return;
+			}
+			m_EkarteAccount = new UserCtrlEkarteAccount(-1, m_ConsultBasicForm.aao, m_KarteBasicForm, m_ConsultBasicForm);
+			m_EkarteAccount.Dock = DockStyle.Fill;
+			pnl_ekarte_account.Controls.Add(m_EkarteAccount);
+			m_use_account = true;
 		}
 
 		private void cbbx_specselect_edit_disp_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ReloadSpecDetail();
 		}
 
 		private void cbbx_specselect_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ReloadSpecDetail();
 		}
 
 		private void c1fg_spec_detail_simple_MouseDoubleClick(object sender, MouseEventArgs e)
 		{
+			C1FlexGrid grid = (C1FlexGrid)sender;
+			int row = grid.HitTest(e.X, e.Y).Row;
+			if (row >= grid.Rows.Fixed && row < grid.Rows.Count)
+			{
+				SetEditingRow(row);
+			}
 		}
 
+		// The days and the doses are one or the other (as cbbx_dose_count_TextChanged keeps them).
 		private void cbbx_dose_days_TextChanged(object sender, EventArgs e)
 		{
+			ComboBox cbbx = (ComboBox)sender;
+			string text = cbbx.Text;
+			if (text == "")
+			{
+				return;
+			}
+			Regex regex = new Regex((string)global::g.kk.aazn());
+			if (regex.IsMatch(text))
+			{
+				text = regex.Replace(text, "");
+				cbbx.TextChanged -= cbbx_dose_days_TextChanged;
+				cbbx.Text = text;
+				cbbx.SelectionStart = cbbx.Text.Length;
+				cbbx.TextChanged += cbbx_dose_days_TextChanged;
+			}
+			if (Versioned.IsNumeric(text) && text.Length >= 2 && text.StartsWith((string)global::g.kk.ylh()))
+			{
+				text = Conversions.ToString(Conversions.ToInteger(text));
+				cbbx.TextChanged -= cbbx_dose_days_TextChanged;
+				cbbx.Text = text;
+				cbbx.SelectionStart = cbbx.Text.Length;
+				cbbx.TextChanged += cbbx_dose_days_TextChanged;
+			}
+			if (text != "")
+			{
+				cbbx_dose_count.Text = "";
+			}
 		}
 
 		private void cbbx_dose_days_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				tbx_comment.Focus();
+			}
 		}
 
 		private void tbx_name_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				tbx_amount1.Focus();
+			}
 		}
 
+		// The whole amount is kept as a number without leading zeros (the fraction has its own box).
 		private void tbx_amount1_TextChanged(object sender, EventArgs e)
 		{
+			TextBox tbx = (TextBox)sender;
+			string text = tbx.Text;
+			if (text == "")
+			{
+				return;
+			}
+			text = new Regex((string)global::g.kk.aazn()).Replace(text, "");
+			if (Versioned.IsNumeric(text) && text.Length >= 2 && text.StartsWith((string)global::g.kk.ylh()))
+			{
+				text = Conversions.ToString(Conversions.ToInteger(text));
+			}
+			if (text != tbx.Text)
+			{
+				tbx.TextChanged -= tbx_amount1_TextChanged;
+				tbx.Text = text;
+				tbx.SelectionStart = tbx.Text.Length;
+				tbx.TextChanged += tbx_amount1_TextChanged;
+			}
 		}
 
 		private void tbx_amount1_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				cbbx_amount2.Focus();
+			}
 		}
 
+		// The input becomes a new item at the end of the consult's prescription.
 		private void btn_add_Click(object sender, EventArgs e)
 		{
+			if (!CheckPsInput())
+			{
+				return;
+			}
+			DataRow dr = m_dtPsItems.NewRow();
+			StorePsInput(dr);
+			dr[(string)global::g.kk.anrh()] = PsItems().Length + 1;
+			m_dtPsItems.Rows.Add(dr);
+			ClearPsInput();
+			RefreshPsList();
+			tbx_name.Focus();
 		}
 
+		// The double-clicked item is taken into the input to be edited.
 		private void c1fg_prescription_list_DoubleClick(object sender, EventArgs e)
 		{
+			DataRow[] items = PsItems();
+			if (m_edit_index < 0 || m_edit_index >= items.Length)
+			{
+				return;
+			}
+			LoadPsInputFromRow(items[m_edit_index]);
+			SetInputMode(1);
 		}
 
+		// The item of the chosen pair of rows.
 		private void c1fg_prescription_list_SelChange(object sender, EventArgs e)
 		{
+			C1FlexGrid grid = (C1FlexGrid)sender;
+			if (!m_edit_mode)
+			{
+				m_edit_index = grid.Row >= grid.Rows.Fixed ? (grid.Row - grid.Rows.Fixed) / 2 : -1;
+			}
 		}
 
 		private void cbbx_medical_type_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ApplyMedicineFilter();
 		}
 
+		// Every medicine again: the search, efficacy and type are cleared.
 		private void btn_all_Click(object sender, EventArgs e)
 		{
+			tbx_search.Text = "";
+			if (cbbx_efficacy_type.Items.Count > 0)
+			{
+				cbbx_efficacy_type.SelectedIndex = 0;
+			}
+			if (cbbx_medical_type.Items.Count > 0)
+			{
+				cbbx_medical_type.SelectedIndex = 0;
+			}
+			ApplyMedicineFilter();
 		}
 
+		// The pet and consult in the title; the medicines, the pet's sets, the consult's items and treatment;
+		// the karte's item list over the treatment box (its fee items go to the spec).
 		private void DialogEkarte_ShokaiPsTreat_Load(object sender, EventArgs e)
 		{
+			SetFormTitle();
+			LoadMedicineMaster();
+			if (m_dtMedicine.Columns.Count > 0)
+			{
+				LoadAllMedicalTypes();
+			}
+			RefreshPsSets();
+			LoadPsItems();
+			RefreshPsList();
+			ClearPsInput();
+			SetInputMode(0);
+			LoadTreatText();
+			tbx_treat.TextChanged += (s, a) => m_treat_edited = true;
+			m_EkarteItemList = new UserCtrlEkarteItemList(m_ConsultBasicForm.w, m_PetID, tbx_treat, btn_treat_undo, btn_treat_last_do);
+			m_EkarteItemList.AddSpecItem += AddSpecByCode;
+			pnl_treat_items.Controls.Add(m_EkarteItemList);
 		}
 
 		private void DialogEkarte_ShokaiPsTreat_Shown(object sender, EventArgs e)
 		{
+			btn_dummy.Focus();
+		}
+
+		// The items of the pet's set, after the present ones.
+		private void AddPsSet(int set_no)
+		{
+			DataRow[] rows = m_dtPsSet.Columns.Count == 0 ? new DataRow[0] : m_dtPsSet.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no), (string)global::g.kk.anrh());
+			if (rows.Length == 0)
+			{
+				MessageBox.Show("処方セット" + Conversions.ToString(set_no) + "は登録されていません。", "処方セット", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				return;
+			}
+			AddPsRows(rows);
+		}
+
+		private void AddPsRows(DataRow[] rows)
+		{
+			int order = PsItems().Length;
+			foreach (DataRow source in rows)
+			{
+				DataRow dr = m_dtPsItems.NewRow();
+				foreach (object column in new object[] { global::g.kk.ypr(), global::g.kk.ahbq(), global::g.kk.ahbr(), global::g.kk.ahbs(), global::g.kk.ahbt(), global::g.kk.ahcc(), global::g.kk.ahcf(), global::g.kk.acnj(), global::g.kk.abqc() })
+				{
+					dr[(string)column] = source[(string)column];
+				}
+				order++;
+				dr[(string)global::g.kk.anrh()] = order;
+				m_dtPsItems.Rows.Add(dr);
+			}
+			RefreshPsList();
 		}
 	}
 }

@@ -220,24 +220,79 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// A fee item is added with the count entered (a whole number from 1); a set is added as it is.
 		private void btn_yes_Click(object sender, EventArgs e)
 		{
+			if (cbbx_count.Enabled)
+			{
+				int count;
+				if (!int.TryParse(cbbx_count.Text.Trim(), out count) || count < 1)
+				{
+					MessageBox.Show("数量は1以上の整数で入力してください。", _consult_type, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					cbbx_count.Focus();
+					return;
+				}
+				spec_count = count;
+			}
+			DialogResult = System.Windows.Forms.DialogResult.Yes;
+			Close();
 		}
 
 		private void cbbx_count_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				btn_yes.Focus();
+			}
 		}
 
+		// An emptied count goes back to the count kept.
 		private void cbbx_count_Leave(object sender, EventArgs e)
 		{
+			if (cbbx_count.Text.Trim() == "")
+			{
+				cbbx_count.Text = Conversions.ToString(spec_count);
+			}
 		}
 
+		// Shows the fee item or the set (its code starts as the treatment dialog's set codes do) that
+		// is to be added to the spec.
 		private void DialogEkarteTreatAndPs_AddSpec_Load(object sender, EventArgs e)
 		{
+			bool is_set = _ryokin_no.StartsWith((string)global::g.kk.ztf(), StringComparison.Ordinal);
+			lbl_msg1.Text = _consult_type + "を明細に追加しますか？";
+			pnl_spec_set.Visible = is_set;
+			pnl_spec_item.Visible = !is_set;
+			if (is_set)
+			{
+				lbl_ryokin_set_no.Text = _ryokin_no;
+				lbl_ryokin_set_name.Text = _ryokin_name;
+			}
+			else
+			{
+				lbl_ryokin_no.Text = _ryokin_no;
+				lbl_ryokin_name.Text = _ryokin_name;
+			}
+			cbbx_count.Enabled = !is_set;
+			for (int i = 1; i <= 10; i++)
+			{
+				cbbx_count.Items.Add(Conversions.ToString(i));
+			}
+			cbbx_count.Text = Conversions.ToString(spec_count);
 		}
 
 		private void DialogEkarteTreatAndPs_AddSpec_Shown(object sender, EventArgs e)
 		{
+			if (cbbx_count.Enabled)
+			{
+				cbbx_count.Focus();
+				cbbx_count.SelectAll();
+			}
+			else
+			{
+				btn_yes.Focus();
+			}
 		}
 
 		// The count the treatment entry reads back (DialogEkarteTreatAndPs.cs:974) under its short name.

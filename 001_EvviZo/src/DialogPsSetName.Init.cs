@@ -60,6 +60,7 @@ namespace EvviZo
 			this.tbx_ps_set_name.Name = "tbx_ps_set_name";
 			this.tbx_ps_set_name.Size = new System.Drawing.Size(160, 23);
 			this.tbx_ps_set_name.TabIndex = 4;
+			this.tbx_ps_set_name.KeyPress += new KeyPressEventHandler(tbx_ps_set_name_KeyPress);
 			//
 			// lbl_msg
 			//
@@ -97,16 +98,28 @@ namespace EvviZo
 
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
+			string name = tbx_ps_set_name.Text.Trim();
+			if (name == "")
+			{
+				MessageBox.Show("セット名を入力してください。", "処方セットの登録", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				tbx_ps_set_name.Focus();
+				return;
+			}
+			m_ps_set_name = name;
+			DialogResult = DialogResult.OK;
 		}
 
+		// The set's present name to change, under the set's number.
 		private void DialogPsSetName_Load(object sender, EventArgs e)
 		{
+			lbl_msg.Text = "今の処方を処方セット" + Conversions.ToString(m_ps_set_no) + "に登録します。";
+			tbx_ps_set_name.Text = m_ps_set_name;
 		}
 
 		// The set name the treatment entry reads back after OK (DialogEkarteTreatAndPs.cs:540) under its short name.
 		internal string gxf
 		{
-			get { return tbx_ps_set_name.Text; }
+			get { return m_ps_set_name; }
 		}
 	}
 }

@@ -3,17 +3,22 @@ namespace EvviZo
 	/// <summary>
 	/// The readable SQL and text table of the karte's item list (UserCtrlEkarteItemList): the SQL pieces its
 	/// queries join (item master a joined to its special symbols b; the pet's info i joined to the pet p; the
-	/// karte's treatment k joined to its consult h), the columns its tables and grids are read by, its filters
+	/// karte's treatment k joined to its consult h; the items of the pet's prescription set), the columns its
+	/// tables and grids are read by (the in-house medicines' name and database number among them), its filters
 	/// and its message.
 	/// </summary>
 	internal static class KarteText
 	{
 		internal const string ColAmount = "default_value";
 		internal const string ColDefaultValue = "default_value";
+		internal const string ColDbNo = "db_no";
 		internal const string ColFloatKigo = "float_kigo";
+		internal const string ColIsNumber = "is_number";
 		internal const string ColKigo = "kigo";
 		internal const string ColKigoNumber = "kigo_number";
+		internal const string ColKigoOrg = "kigo_org";
 		internal const string ColLastDoText = "treat_text";
+		internal const string ColMedicineName = "medicine_name";
 		internal const string ColReserveNumber = "reserve_number";
 		internal const string ColSpecialId = "special_id";
 		internal const string FilterAndSubCate = " AND sub_cate = ";
@@ -38,6 +43,8 @@ namespace EvviZo
 		internal const string SqlPetInfoAlias = " AS i";
 		internal const string SqlPetJoinOn = " AS p ON i.pet_id = p.pet_id";
 		internal const string SqlPetOrderBy = " ORDER BY i.pet_id";
+		internal const string SqlPsSetItemsOfSet = " WHERE ps_set_id IN (SELECT ps_set_id FROM ";
+		internal const string SqlPsSetOfPet = " WHERE pet_id = @pet_id AND set_no = @set_no)";
 		internal const string SqlRpreTail = " ORDER BY disp_number";
 		internal const string SqlSelectFrom = "SELECT * FROM ";
 		internal const string SqlWhereMidCateIn = " WHERE mid_cate IN (";

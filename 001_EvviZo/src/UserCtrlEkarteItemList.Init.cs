@@ -9,6 +9,8 @@ using System.Drawing;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
+using System.Text;
+using System.Text.RegularExpressions;
 
 namespace EvviZo
 {
@@ -32,9 +34,9 @@ namespace EvviZo
 			this.c1fg_treat_mid_cateRenamed = new C1.Win.C1FlexGrid.C1FlexGrid();
 			this.C1DockingTabPage5Renamed = new C1.Win.C1Command.C1DockingTabPage();
 			this.pnl_ps_setRenamed = new System.Windows.Forms.Panel();
-			this.btn_ps_set3Renamed = new System.Windows.Forms.Button();
-			this.btn_ps_set1Renamed = new System.Windows.Forms.Button();
-			this.btn_ps_set2Renamed = new System.Windows.Forms.Button();
+			this.btn_ps_set3 = new System.Windows.Forms.Button();
+			this.btn_ps_set1 = new System.Windows.Forms.Button();
+			this.btn_ps_set2 = new System.Windows.Forms.Button();
 			this.Label11Renamed = new System.Windows.Forms.Label();
 			this.Panel2Renamed = new System.Windows.Forms.Panel();
 			this.pnl_admin_methodRenamed = new System.Windows.Forms.Panel();
@@ -42,7 +44,7 @@ namespace EvviZo
 			this.rbtn_admin_IMRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_admin_IVRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_admin_SCRenamed = new System.Windows.Forms.RadioButton();
-			this.rbtn_admin_userRenamed = new System.Windows.Forms.RadioButton();
+			this.rbtn_admin_user = new System.Windows.Forms.RadioButton();
 			this.rbtn_admin_eyeRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_admin_rectumRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_admin_inhalantRenamed = new System.Windows.Forms.RadioButton();
@@ -54,12 +56,12 @@ namespace EvviZo
 			this.rbtn_admin_noseRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_admin_PORenamed = new System.Windows.Forms.RadioButton();
 			this.tbx_admin_userRenamed = new System.Windows.Forms.TextBox();
-			this.btn_medicine_addRenamed = new System.Windows.Forms.Button();
+			this.btn_medicine_add = new System.Windows.Forms.Button();
 			this.lbl_adminRenamed = new System.Windows.Forms.Label();
-			this.tbx_medicine_amount1Renamed = new System.Windows.Forms.TextBox();
-			this.cbbx_medicine_amount2Renamed = new System.Windows.Forms.ComboBox();
+			this.tbx_medicine_amount1 = new System.Windows.Forms.TextBox();
+			this.cbbx_medicine_amount2 = new System.Windows.Forms.ComboBox();
 			this.pnl_medicine_amount_unitRenamed = new System.Windows.Forms.Panel();
-			this.rbtn_unit_userRenamed = new System.Windows.Forms.RadioButton();
+			this.rbtn_unit_user = new System.Windows.Forms.RadioButton();
 			this.rbtn_unit_dropRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_unit_packetRenamed = new System.Windows.Forms.RadioButton();
 			this.rbtn_unit_TANNIRenamed = new System.Windows.Forms.RadioButton();
@@ -73,19 +75,19 @@ namespace EvviZo
 			this.lbl_nameRenamed = new System.Windows.Forms.Label();
 			this.Panel1Renamed = new System.Windows.Forms.Panel();
 			this.Label8Renamed = new System.Windows.Forms.Label();
-			this.btn_medicine_detailRenamed = new System.Windows.Forms.Button();
+			this.btn_medicine_detail = new System.Windows.Forms.Button();
 			this.Label10Renamed = new System.Windows.Forms.Label();
 			this.Label9Renamed = new System.Windows.Forms.Label();
 			this.lbl_medicine_admin_doseRenamed = new System.Windows.Forms.Label();
 			this.lbl_medicine_efficacyRenamed = new System.Windows.Forms.Label();
 			this.Label5Renamed = new System.Windows.Forms.Label();
 			this.Label4Renamed = new System.Windows.Forms.Label();
-			this.btn_medicine_allRenamed = new System.Windows.Forms.Button();
+			this.btn_medicine_all = new System.Windows.Forms.Button();
 			this.Label7Renamed = new System.Windows.Forms.Label();
-			this.tbx_medicine_searchRenamed = new System.Windows.Forms.TextBox();
-			this.cbbx_efficacy_typeRenamed = new System.Windows.Forms.ComboBox();
-			this.cbbx_medical_typeRenamed = new System.Windows.Forms.ComboBox();
-			this.c1fg_medicine_listRenamed = new C1.Win.C1FlexGrid.C1FlexGrid();
+			this.tbx_medicine_search = new System.Windows.Forms.TextBox();
+			this.cbbx_efficacy_type = new System.Windows.Forms.ComboBox();
+			this.cbbx_medical_type = new System.Windows.Forms.ComboBox();
+			this.c1fg_medicine_list = new C1.Win.C1FlexGrid.C1FlexGrid();
 			this.C1DockingTab1Renamed.SuspendLayout();
 			this.C1DockingTabPage1Renamed.SuspendLayout();
 			this.C1DockingTabPage2Renamed.SuspendLayout();
@@ -194,6 +196,7 @@ namespace EvviZo
 			this.btn_ps_set3Renamed.Name = "btn_ps_set3Renamed";
 			this.btn_ps_set3Renamed.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set3Renamed.TabIndex = 15;
+			this.btn_ps_set3Renamed.Text = "セット3";
 			this.btn_ps_set3Renamed.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set1Renamed
@@ -202,6 +205,7 @@ namespace EvviZo
 			this.btn_ps_set1Renamed.Name = "btn_ps_set1Renamed";
 			this.btn_ps_set1Renamed.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set1Renamed.TabIndex = 16;
+			this.btn_ps_set1Renamed.Text = "セット1";
 			this.btn_ps_set1Renamed.UseVisualStyleBackColor = true;
 			//
 			// btn_ps_set2Renamed
@@ -210,6 +214,7 @@ namespace EvviZo
 			this.btn_ps_set2Renamed.Name = "btn_ps_set2Renamed";
 			this.btn_ps_set2Renamed.Size = new System.Drawing.Size(88, 28);
 			this.btn_ps_set2Renamed.TabIndex = 17;
+			this.btn_ps_set2Renamed.Text = "セット2";
 			this.btn_ps_set2Renamed.UseVisualStyleBackColor = true;
 			//
 			// Label11Renamed
@@ -228,131 +233,146 @@ namespace EvviZo
 			//
 			this.pnl_admin_methodRenamed.Location = new System.Drawing.Point(512, 1966);
 			this.pnl_admin_methodRenamed.Name = "pnl_admin_methodRenamed";
-			this.pnl_admin_methodRenamed.Size = new System.Drawing.Size(200, 120);
+			this.pnl_admin_methodRenamed.Size = new System.Drawing.Size(384, 162);
 			//
 			// rbtn_admin_IVHRenamed
 			//
-			this.rbtn_admin_IVHRenamed.Location = new System.Drawing.Point(12, 2092);
+			this.rbtn_admin_IVHRenamed.Location = new System.Drawing.Point(132, 32);
 			this.rbtn_admin_IVHRenamed.Name = "rbtn_admin_IVHRenamed";
 			this.rbtn_admin_IVHRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IVHRenamed.TabIndex = 21;
+			this.rbtn_admin_IVHRenamed.Text = "IVH";
 			this.rbtn_admin_IVHRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IMRenamed
 			//
-			this.rbtn_admin_IMRenamed.Location = new System.Drawing.Point(138, 2092);
+			this.rbtn_admin_IMRenamed.Location = new System.Drawing.Point(132, 6);
 			this.rbtn_admin_IMRenamed.Name = "rbtn_admin_IMRenamed";
 			this.rbtn_admin_IMRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IMRenamed.TabIndex = 22;
+			this.rbtn_admin_IMRenamed.Text = "筋注";
 			this.rbtn_admin_IMRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IVRenamed
 			//
-			this.rbtn_admin_IVRenamed.Location = new System.Drawing.Point(264, 2092);
+			this.rbtn_admin_IVRenamed.Location = new System.Drawing.Point(258, 6);
 			this.rbtn_admin_IVRenamed.Name = "rbtn_admin_IVRenamed";
 			this.rbtn_admin_IVRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IVRenamed.TabIndex = 23;
+			this.rbtn_admin_IVRenamed.Text = "静注";
 			this.rbtn_admin_IVRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SCRenamed
 			//
-			this.rbtn_admin_SCRenamed.Location = new System.Drawing.Point(390, 2092);
+			this.rbtn_admin_SCRenamed.Location = new System.Drawing.Point(6, 32);
 			this.rbtn_admin_SCRenamed.Name = "rbtn_admin_SCRenamed";
 			this.rbtn_admin_SCRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SCRenamed.TabIndex = 24;
+			this.rbtn_admin_SCRenamed.Text = "皮下注";
 			this.rbtn_admin_SCRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_userRenamed
 			//
-			this.rbtn_admin_userRenamed.Location = new System.Drawing.Point(516, 2092);
+			this.rbtn_admin_userRenamed.Location = new System.Drawing.Point(258, 110);
 			this.rbtn_admin_userRenamed.Name = "rbtn_admin_userRenamed";
 			this.rbtn_admin_userRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_userRenamed.TabIndex = 25;
+			this.rbtn_admin_userRenamed.Text = "その他";
 			this.rbtn_admin_userRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_eyeRenamed
 			//
-			this.rbtn_admin_eyeRenamed.Location = new System.Drawing.Point(642, 2092);
+			this.rbtn_admin_eyeRenamed.Location = new System.Drawing.Point(258, 32);
 			this.rbtn_admin_eyeRenamed.Name = "rbtn_admin_eyeRenamed";
 			this.rbtn_admin_eyeRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_eyeRenamed.TabIndex = 26;
+			this.rbtn_admin_eyeRenamed.Text = "点眼";
 			this.rbtn_admin_eyeRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_rectumRenamed
 			//
-			this.rbtn_admin_rectumRenamed.Location = new System.Drawing.Point(12, 2118);
+			this.rbtn_admin_rectumRenamed.Location = new System.Drawing.Point(258, 58);
 			this.rbtn_admin_rectumRenamed.Name = "rbtn_admin_rectumRenamed";
 			this.rbtn_admin_rectumRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_rectumRenamed.TabIndex = 27;
+			this.rbtn_admin_rectumRenamed.Text = "直腸内";
 			this.rbtn_admin_rectumRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_inhalantRenamed
 			//
-			this.rbtn_admin_inhalantRenamed.Location = new System.Drawing.Point(138, 2118);
+			this.rbtn_admin_inhalantRenamed.Location = new System.Drawing.Point(6, 84);
 			this.rbtn_admin_inhalantRenamed.Name = "rbtn_admin_inhalantRenamed";
 			this.rbtn_admin_inhalantRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_inhalantRenamed.TabIndex = 28;
+			this.rbtn_admin_inhalantRenamed.Text = "吸入";
 			this.rbtn_admin_inhalantRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_patchRenamed
 			//
-			this.rbtn_admin_patchRenamed.Location = new System.Drawing.Point(264, 2118);
+			this.rbtn_admin_patchRenamed.Location = new System.Drawing.Point(132, 84);
 			this.rbtn_admin_patchRenamed.Name = "rbtn_admin_patchRenamed";
 			this.rbtn_admin_patchRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_patchRenamed.TabIndex = 29;
+			this.rbtn_admin_patchRenamed.Text = "貼付";
 			this.rbtn_admin_patchRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_foreskinRenamed
 			//
-			this.rbtn_admin_foreskinRenamed.Location = new System.Drawing.Point(390, 2118);
+			this.rbtn_admin_foreskinRenamed.Location = new System.Drawing.Point(258, 84);
 			this.rbtn_admin_foreskinRenamed.Name = "rbtn_admin_foreskinRenamed";
 			this.rbtn_admin_foreskinRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_foreskinRenamed.TabIndex = 30;
+			this.rbtn_admin_foreskinRenamed.Text = "包皮内";
 			this.rbtn_admin_foreskinRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_vaginaRenamed
 			//
-			this.rbtn_admin_vaginaRenamed.Location = new System.Drawing.Point(516, 2118);
+			this.rbtn_admin_vaginaRenamed.Location = new System.Drawing.Point(6, 110);
 			this.rbtn_admin_vaginaRenamed.Name = "rbtn_admin_vaginaRenamed";
 			this.rbtn_admin_vaginaRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_vaginaRenamed.TabIndex = 31;
+			this.rbtn_admin_vaginaRenamed.Text = "膣内";
 			this.rbtn_admin_vaginaRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_externalRenamed
 			//
-			this.rbtn_admin_externalRenamed.Location = new System.Drawing.Point(642, 2118);
+			this.rbtn_admin_externalRenamed.Location = new System.Drawing.Point(132, 110);
 			this.rbtn_admin_externalRenamed.Name = "rbtn_admin_externalRenamed";
 			this.rbtn_admin_externalRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_externalRenamed.TabIndex = 32;
+			this.rbtn_admin_externalRenamed.Text = "外用";
 			this.rbtn_admin_externalRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_earRenamed
 			//
-			this.rbtn_admin_earRenamed.Location = new System.Drawing.Point(12, 2144);
+			this.rbtn_admin_earRenamed.Location = new System.Drawing.Point(6, 58);
 			this.rbtn_admin_earRenamed.Name = "rbtn_admin_earRenamed";
 			this.rbtn_admin_earRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_earRenamed.TabIndex = 33;
+			this.rbtn_admin_earRenamed.Text = "点耳";
 			this.rbtn_admin_earRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_noseRenamed
 			//
-			this.rbtn_admin_noseRenamed.Location = new System.Drawing.Point(138, 2144);
+			this.rbtn_admin_noseRenamed.Location = new System.Drawing.Point(132, 58);
 			this.rbtn_admin_noseRenamed.Name = "rbtn_admin_noseRenamed";
 			this.rbtn_admin_noseRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_noseRenamed.TabIndex = 34;
+			this.rbtn_admin_noseRenamed.Text = "点鼻";
 			this.rbtn_admin_noseRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_PORenamed
 			//
-			this.rbtn_admin_PORenamed.Location = new System.Drawing.Point(264, 2144);
+			this.rbtn_admin_PORenamed.Location = new System.Drawing.Point(6, 6);
 			this.rbtn_admin_PORenamed.Name = "rbtn_admin_PORenamed";
 			this.rbtn_admin_PORenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_PORenamed.TabIndex = 35;
+			this.rbtn_admin_PORenamed.Text = "経口";
 			this.rbtn_admin_PORenamed.UseVisualStyleBackColor = true;
 			//
 			// tbx_admin_userRenamed
 			//
-			this.tbx_admin_userRenamed.Location = new System.Drawing.Point(390, 2144);
+			this.tbx_admin_userRenamed.Location = new System.Drawing.Point(6, 136);
 			this.tbx_admin_userRenamed.Name = "tbx_admin_userRenamed";
 			this.tbx_admin_userRenamed.Size = new System.Drawing.Size(160, 23);
 			this.tbx_admin_userRenamed.TabIndex = 36;
@@ -363,6 +383,7 @@ namespace EvviZo
 			this.btn_medicine_addRenamed.Name = "btn_medicine_addRenamed";
 			this.btn_medicine_addRenamed.Size = new System.Drawing.Size(88, 28);
 			this.btn_medicine_addRenamed.TabIndex = 37;
+			this.btn_medicine_addRenamed.Text = "追加";
 			this.btn_medicine_addRenamed.UseVisualStyleBackColor = true;
 			//
 			// lbl_adminRenamed
@@ -389,75 +410,83 @@ namespace EvviZo
 			//
 			this.pnl_medicine_amount_unitRenamed.Location = new System.Drawing.Point(344, 2178);
 			this.pnl_medicine_amount_unitRenamed.Name = "pnl_medicine_amount_unitRenamed";
-			this.pnl_medicine_amount_unitRenamed.Size = new System.Drawing.Size(200, 120);
+			this.pnl_medicine_amount_unitRenamed.Size = new System.Drawing.Size(384, 84);
 			//
 			// rbtn_unit_userRenamed
 			//
-			this.rbtn_unit_userRenamed.Location = new System.Drawing.Point(550, 2178);
+			this.rbtn_unit_userRenamed.Location = new System.Drawing.Point(132, 58);
 			this.rbtn_unit_userRenamed.Name = "rbtn_unit_userRenamed";
 			this.rbtn_unit_userRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_userRenamed.TabIndex = 42;
+			this.rbtn_unit_userRenamed.Text = "その他";
 			this.rbtn_unit_userRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_dropRenamed
 			//
-			this.rbtn_unit_dropRenamed.Location = new System.Drawing.Point(676, 2178);
+			this.rbtn_unit_dropRenamed.Location = new System.Drawing.Point(6, 58);
 			this.rbtn_unit_dropRenamed.Name = "rbtn_unit_dropRenamed";
 			this.rbtn_unit_dropRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_dropRenamed.TabIndex = 43;
+			this.rbtn_unit_dropRenamed.Text = "滴";
 			this.rbtn_unit_dropRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_packetRenamed
 			//
-			this.rbtn_unit_packetRenamed.Location = new System.Drawing.Point(12, 2304);
+			this.rbtn_unit_packetRenamed.Location = new System.Drawing.Point(6, 32);
 			this.rbtn_unit_packetRenamed.Name = "rbtn_unit_packetRenamed";
 			this.rbtn_unit_packetRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_packetRenamed.TabIndex = 44;
+			this.rbtn_unit_packetRenamed.Text = "包";
 			this.rbtn_unit_packetRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_TANNIRenamed
 			//
-			this.rbtn_unit_TANNIRenamed.Location = new System.Drawing.Point(138, 2304);
+			this.rbtn_unit_TANNIRenamed.Location = new System.Drawing.Point(258, 32);
 			this.rbtn_unit_TANNIRenamed.Name = "rbtn_unit_TANNIRenamed";
 			this.rbtn_unit_TANNIRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_TANNIRenamed.TabIndex = 45;
+			this.rbtn_unit_TANNIRenamed.Text = "単位";
 			this.rbtn_unit_TANNIRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_countRenamed
 			//
-			this.rbtn_unit_countRenamed.Location = new System.Drawing.Point(264, 2304);
+			this.rbtn_unit_countRenamed.Location = new System.Drawing.Point(132, 32);
 			this.rbtn_unit_countRenamed.Name = "rbtn_unit_countRenamed";
 			this.rbtn_unit_countRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_countRenamed.TabIndex = 46;
+			this.rbtn_unit_countRenamed.Text = "個";
 			this.rbtn_unit_countRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_tabletRenamed
 			//
-			this.rbtn_unit_tabletRenamed.Location = new System.Drawing.Point(390, 2304);
+			this.rbtn_unit_tabletRenamed.Location = new System.Drawing.Point(258, 6);
 			this.rbtn_unit_tabletRenamed.Name = "rbtn_unit_tabletRenamed";
 			this.rbtn_unit_tabletRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_tabletRenamed.TabIndex = 47;
+			this.rbtn_unit_tabletRenamed.Text = "錠";
 			this.rbtn_unit_tabletRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_mgRenamed
 			//
-			this.rbtn_unit_mgRenamed.Location = new System.Drawing.Point(516, 2304);
+			this.rbtn_unit_mgRenamed.Location = new System.Drawing.Point(6, 6);
 			this.rbtn_unit_mgRenamed.Name = "rbtn_unit_mgRenamed";
 			this.rbtn_unit_mgRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_mgRenamed.TabIndex = 48;
+			this.rbtn_unit_mgRenamed.Text = "mg";
 			this.rbtn_unit_mgRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_unit_mlRenamed
 			//
-			this.rbtn_unit_mlRenamed.Location = new System.Drawing.Point(642, 2304);
+			this.rbtn_unit_mlRenamed.Location = new System.Drawing.Point(132, 6);
 			this.rbtn_unit_mlRenamed.Name = "rbtn_unit_mlRenamed";
 			this.rbtn_unit_mlRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_unit_mlRenamed.TabIndex = 49;
+			this.rbtn_unit_mlRenamed.Text = "ml";
 			this.rbtn_unit_mlRenamed.UseVisualStyleBackColor = true;
 			//
 			// tbx_medicine_unit_userRenamed
 			//
-			this.tbx_medicine_unit_userRenamed.Location = new System.Drawing.Point(12, 2330);
+			this.tbx_medicine_unit_userRenamed.Location = new System.Drawing.Point(258, 58);
 			this.tbx_medicine_unit_userRenamed.Name = "tbx_medicine_unit_userRenamed";
 			this.tbx_medicine_unit_userRenamed.Size = new System.Drawing.Size(160, 23);
 			this.tbx_medicine_unit_userRenamed.TabIndex = 50;
@@ -499,6 +528,7 @@ namespace EvviZo
 			this.btn_medicine_detailRenamed.Name = "btn_medicine_detailRenamed";
 			this.btn_medicine_detailRenamed.Size = new System.Drawing.Size(88, 28);
 			this.btn_medicine_detailRenamed.TabIndex = 56;
+			this.btn_medicine_detailRenamed.Text = "詳細";
 			this.btn_medicine_detailRenamed.UseVisualStyleBackColor = true;
 			//
 			// Label10Renamed
@@ -543,6 +573,7 @@ namespace EvviZo
 			this.btn_medicine_allRenamed.Name = "btn_medicine_allRenamed";
 			this.btn_medicine_allRenamed.Size = new System.Drawing.Size(88, 28);
 			this.btn_medicine_allRenamed.TabIndex = 63;
+			this.btn_medicine_allRenamed.Text = "すべて";
 			this.btn_medicine_allRenamed.UseVisualStyleBackColor = true;
 			//
 			// Label7Renamed
@@ -588,6 +619,31 @@ namespace EvviZo
 			//
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.Size = new System.Drawing.Size(820, 2736);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_mgRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_mlRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_tabletRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_packetRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_countRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_TANNIRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_dropRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.rbtn_unit_userRenamed);
+			this.pnl_medicine_amount_unitRenamed.Controls.Add(this.tbx_medicine_unit_userRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_PORenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_IMRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_IVRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_SCRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_IVHRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_eyeRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_earRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_noseRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_rectumRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_inhalantRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_patchRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_foreskinRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_vaginaRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_externalRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.rbtn_admin_userRenamed);
+			this.pnl_admin_methodRenamed.Controls.Add(this.tbx_admin_userRenamed);
 			this.Controls.Add(this.c1fg_medicine_listRenamed);
 			this.Controls.Add(this.cbbx_medical_typeRenamed);
 			this.Controls.Add(this.cbbx_efficacy_typeRenamed);
@@ -606,36 +662,11 @@ namespace EvviZo
 			this.Controls.Add(this.lbl_nameRenamed);
 			this.Controls.Add(this.tbx_medicine_nameRenamed);
 			this.Controls.Add(this.lbl_amountRenamed);
-			this.Controls.Add(this.tbx_medicine_unit_userRenamed);
-			this.Controls.Add(this.rbtn_unit_mlRenamed);
-			this.Controls.Add(this.rbtn_unit_mgRenamed);
-			this.Controls.Add(this.rbtn_unit_tabletRenamed);
-			this.Controls.Add(this.rbtn_unit_countRenamed);
-			this.Controls.Add(this.rbtn_unit_TANNIRenamed);
-			this.Controls.Add(this.rbtn_unit_packetRenamed);
-			this.Controls.Add(this.rbtn_unit_dropRenamed);
-			this.Controls.Add(this.rbtn_unit_userRenamed);
 			this.Controls.Add(this.pnl_medicine_amount_unitRenamed);
 			this.Controls.Add(this.cbbx_medicine_amount2Renamed);
 			this.Controls.Add(this.tbx_medicine_amount1Renamed);
 			this.Controls.Add(this.lbl_adminRenamed);
 			this.Controls.Add(this.btn_medicine_addRenamed);
-			this.Controls.Add(this.tbx_admin_userRenamed);
-			this.Controls.Add(this.rbtn_admin_PORenamed);
-			this.Controls.Add(this.rbtn_admin_noseRenamed);
-			this.Controls.Add(this.rbtn_admin_earRenamed);
-			this.Controls.Add(this.rbtn_admin_externalRenamed);
-			this.Controls.Add(this.rbtn_admin_vaginaRenamed);
-			this.Controls.Add(this.rbtn_admin_foreskinRenamed);
-			this.Controls.Add(this.rbtn_admin_patchRenamed);
-			this.Controls.Add(this.rbtn_admin_inhalantRenamed);
-			this.Controls.Add(this.rbtn_admin_rectumRenamed);
-			this.Controls.Add(this.rbtn_admin_eyeRenamed);
-			this.Controls.Add(this.rbtn_admin_userRenamed);
-			this.Controls.Add(this.rbtn_admin_SCRenamed);
-			this.Controls.Add(this.rbtn_admin_IVRenamed);
-			this.Controls.Add(this.rbtn_admin_IMRenamed);
-			this.Controls.Add(this.rbtn_admin_IVHRenamed);
 			this.Controls.Add(this.pnl_admin_methodRenamed);
 			this.Controls.Add(this.Panel2Renamed);
 			this.Controls.Add(this.Label11Renamed);
@@ -669,78 +700,420 @@ namespace EvviZo
 
 		private void btn_ps_set3_Clicked(object sender, EventArgs e)
 		{
+			insert_ps_set(3);
 		}
 
 		private void btn_ps_set1_Clicked(object sender, EventArgs e)
 		{
+			insert_ps_set(1);
 		}
 
 		private void btn_ps_set2_Clicked(object sender, EventArgs e)
 		{
+			insert_ps_set(2);
 		}
 
 		private void rbtn_admin_user_Click(object sender, EventArgs e)
 		{
+			tbx_admin_user.Focus();
 		}
 
 		private void rbtn_admin_user_CheckedChanged(object sender, EventArgs e)
 		{
+			tbx_admin_user.Enabled = rbtn_admin_user.Checked;
 		}
 
+		// The medicine entered (name, amount and unit, how it is given) goes into the box as one line.
 		private void Button_admin_Click(object sender, EventArgs e)
 		{
+			string name = tbx_medicine_name.Text.Trim();
+			if (name == "")
+			{
+				MessageBox.Show("薬品名を入力してください。", "処方の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				tbx_medicine_name.Focus();
+				return;
+			}
+			string amount = tbx_medicine_amount1.Text.Trim();
+			string fraction = cbbx_medicine_amount2.Text.Trim();
+			if (fraction != "")
+			{
+				amount += (amount != "" ? " " : "") + fraction;
+			}
+			if (amount != "")
+			{
+				amount += checked_text(pnl_unit_buttons(), rbtn_unit_user, tbx_medicine_unit_user);
+			}
+			string line = name;
+			foreach (string part in new string[] { amount, checked_text(pnl_admin_buttons(), rbtn_admin_user, tbx_admin_user) })
+			{
+				if (part != "")
+				{
+					line += " " + part;
+				}
+			}
+			insert_text(line + "\r\n");
 		}
 
+		// The whole amount is kept as a number without leading zeros (the fraction has its own box).
 		private void tbx_medicine_amount1_TextChanged(object sender, EventArgs e)
 		{
+			TextBox tbx = (TextBox)sender;
+			string text = tbx.Text;
+			if (text == "")
+			{
+				return;
+			}
+			Regex regex = new Regex(global::g.kk.aazn());
+			if (regex.IsMatch(text))
+			{
+				text = regex.Replace(text, "");
+			}
+			if (Versioned.IsNumeric(text) && text.Length >= 2 && text.StartsWith(global::g.kk.ylh()))
+			{
+				text = Conversions.ToString(Conversions.ToInteger(text));
+			}
+			if (text != tbx.Text)
+			{
+				tbx.TextChanged -= tbx_medicine_amount1_TextChanged;
+				tbx.Text = text;
+				tbx.SelectionStart = tbx.Text.Length;
+				tbx.TextChanged += tbx_medicine_amount1_TextChanged;
+			}
 		}
 
 		private void medicine_amount1_keypress_event(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				cbbx_medicine_amount2.Focus();
+			}
 		}
 
 		private void medicine_amount2_keypress_event(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				btn_medicine_add.Focus();
+			}
 		}
 
 		private void rbtn_unit_user_Click(object sender, EventArgs e)
 		{
+			tbx_medicine_unit_user.Focus();
 		}
 
 		private void rbtn_unit_user_CheckedChanged(object sender, EventArgs e)
 		{
+			tbx_medicine_unit_user.Enabled = rbtn_unit_user.Checked;
 		}
 
+		// The chosen medicine's page of the medicine database.
 		private void lbl_medicine_zoom_Clicked(object sender, EventArgs e)
 		{
+			DataRow dr = selected_medicine();
+			if (dr == null)
+			{
+				MessageBox.Show("薬品を選択してください。", "薬品の詳細", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			new DialogEkarteMedicalDB_Web(Convert.ToString(dr[KarteText.ColDbNo])).ShowDialog(this);
 		}
 
+		// Every medicine again: the search, efficacy and type are cleared.
 		private void Button_all_Click(object sender, EventArgs e)
 		{
+			tbx_medicine_search.Text = "";
+			if (cbbx_efficacy_type.Items.Count > 0)
+			{
+				cbbx_efficacy_type.SelectedIndex = 0;
+			}
+			if (cbbx_medical_type.Items.Count > 0)
+			{
+				cbbx_medical_type.SelectedIndex = 0;
+			}
+			show_medicine_list();
 		}
 
 		private void TextBox_Search_TextChanged(object sender, EventArgs e)
 		{
+			show_medicine_list();
 		}
 
 		private void Combobox_medical_type_Clicked(object sender, EventArgs e)
 		{
+			show_medicine_list();
 		}
 
 		private void c1fg_medicine_list_SelChange(object sender, EventArgs e)
 		{
+			DataRow dr = selected_medicine();
+			if (dr != null)
+			{
+				tbx_medicine_name.Text = Convert.ToString(dr[KarteText.ColMedicineName]);
+			}
 		}
 
+		// The double-clicked medicine is taken and its amount is entered next.
 		private void c1fg_medicine_list_DoubleClick(object sender, EventArgs e)
 		{
+			if (selected_medicine() != null)
+			{
+				c1fg_medicine_list_SelChange(sender, e);
+				tbx_medicine_amount1.Focus();
+			}
 		}
 
 		private void c1fg_medicine_list_Leave(object sender, EventArgs e)
 		{
+			OnLeaved(sender, e);
 		}
 
+		// The box the medicine goes into is marked while the list is in use.
 		private void c1fg_medicine_list_Enter(object sender, EventArgs e)
 		{
+			if (m_Tbx != null)
+			{
+				m_Tbx.BackColor = Color.LemonChiffon;
+			}
+		}
+
+		private void load_item_data()
+		{
+			get_item_master();
+			get_hospital_prescription();
+		}
+
+		// Each tab's grids: its middle categories, and the items of the chosen one (at first the
+		// category's preset items); an item clicked goes into the box.
+		private void init_item_grids()
+		{
+			init_item_grid(c1fg_cc_mid_cate, c1fg_cc, m_MidCateTest);
+			init_item_grid(c1fg_sx_mid_cate, c1fg_sx, m_MidCateSyarui);
+			init_item_grid(c1fg_diag_mid_cate, c1fg_diag, m_MidCateDx);
+			init_item_grid(c1fg_treat_mid_cate, c1fg_treat, m_MidCateTreat);
+			C1DockingTab1.SelectedIndexChanging += C1DockingTab1_Leave;
+			if (m_Tbx != null)
+			{
+				m_Tbx.Enter += OnTboxEntered;
+				m_Tbx.TextChanged += OnTboxTextChanged;
+				m_Tbx.KeyPress += OnTboxKeyPress;
+			}
+		}
+
+		private void init_item_grid(C1.Win.C1FlexGrid.C1FlexGrid mid, C1.Win.C1FlexGrid.C1FlexGrid items, int mid_cate)
+		{
+			mid.Rows.Count = 1;
+			mid.Cols.Count = 2;
+			mid.Cols.Fixed = 0;
+			mid.Cols[1].Visible = false;
+			mid.AllowEditing = false;
+			items.Rows.Count = 1;
+			items.Cols.Count = 8;
+			items.Cols.Fixed = 0;
+			items.AllowEditing = false;
+			string[] names = { KarteText.ColSpecialId, KarteText.ColKigoNumber, KarteText.ColKigo, KarteText.ColFloatKigo, KarteText.ColReserveNumber, KarteText.ColKigoOrg, KarteText.ColDefaultValue, KarteText.ColIsNumber };
+			for (int i = 0; i < names.Length; i++)
+			{
+				items.Cols[i].Name = names[i];
+				items.Cols[i].Visible = names[i] == KarteText.ColKigo || names[i] == KarteText.ColIsNumber;
+			}
+			if (m_dtbl_item.Columns.Contains("mid_cate"))
+			{
+				get_data(mid, mid_cate);
+			}
+			get_data_spec(items, mid_cate, 99);
+			mid.SelChange += (sender, e) =>
+			{
+				if (mid.Row >= mid.Rows.Fixed)
+				{
+					get_data_spec(items, mid_cate, Convert.ToInt32(mid[mid.Row, 1]));
+				}
+			};
+			items.Click += OnMIDCATEClicked;
+			items.DoubleClick += OnDblClicked;
+			items.Leave += OnItemGridLeaved;
+		}
+
+		// The in-house medicines: efficacy and type to choose from, and the list.
+		private void init_medicine_list()
+		{
+			c1fg_medicine_list.Rows.Count = 1;
+			c1fg_medicine_list.Cols.Count = 3;
+			c1fg_medicine_list.Cols.Fixed = 0;
+			c1fg_medicine_list.AllowEditing = false;
+			c1fg_medicine_list[0, 0] = "薬品名";
+			c1fg_medicine_list[0, 1] = "分類";
+			c1fg_medicine_list[0, 2] = "効能";
+			cbbx_efficacy_type.Items.Clear();
+			cbbx_efficacy_type.Items.Add("(すべて)");
+			if (!m_dtbl_rpre.Columns.Contains("Group_ID"))
+			{
+				fill_cbbx_medical_type(new List<string> { "(すべて)" });
+				return;
+			}
+			foreach (DataRow dr in m_dtbl_rpre.Select(null, "Group_ID"))
+			{
+				string efficacy = Convert.ToString(dr["Group_ID"]).Trim();
+				if (!cbbx_efficacy_type.Items.Contains(efficacy))
+				{
+					cbbx_efficacy_type.Items.Add(efficacy);
+				}
+			}
+			cbbx_efficacy_type.SelectedIndex = 0;
+		}
+
+		private void search_by_efficacy_type()
+		{
+			if (!m_dtbl_rpre.Columns.Contains("Group_ID"))
+			{
+				return;
+			}
+			if (cbbx_efficacy_type.SelectedIndex <= 0)
+			{
+				change_efficacy_type();
+			}
+			else
+			{
+				change_medicine_type(cbbx_efficacy_type.Text);
+			}
+			show_medicine_list();
+		}
+
+		private void fill_cbbx_medical_type(List<string> keyList)
+		{
+			cbbx_medical_type.Items.Clear();
+			cbbx_medical_type.Items.AddRange(keyList.ToArray());
+			cbbx_medical_type.SelectedIndex = 0;
+		}
+
+		// The medicines of the chosen efficacy and type whose name holds the search text.
+		private void show_medicine_list()
+		{
+			c1fg_medicine_list.Rows.Count = 1;
+			if (!m_dtbl_rpre.Columns.Contains(KarteText.ColMedicineName))
+			{
+				return;
+			}
+			List<string> filters = new List<string>();
+			if (cbbx_efficacy_type.SelectedIndex > 0)
+			{
+				filters.Add("Group_ID = '" + cbbx_efficacy_type.Text.Replace("'", "''") + "'");
+			}
+			if (cbbx_medical_type.SelectedIndex > 0)
+			{
+				filters.Add("SortKey = '" + cbbx_medical_type.Text.Replace("'", "''") + "'");
+			}
+			if (tbx_medicine_search.Text != "")
+			{
+				filters.Add(KarteText.ColMedicineName + " LIKE '%" + tbx_medicine_search.Text.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]") + "%'");
+			}
+			foreach (DataRow dr in m_dtbl_rpre.Select(string.Join(" AND ", filters.ToArray()), "disp_number"))
+			{
+				c1fg_medicine_list.AddItem(new object[] { dr[KarteText.ColMedicineName], dr["SortKey"], dr["Group_ID"] });
+				c1fg_medicine_list.Rows[c1fg_medicine_list.Rows.Count - 1].UserData = dr;
+			}
+		}
+
+		private DataRow selected_medicine()
+		{
+			int row = c1fg_medicine_list.Row;
+			if (row < c1fg_medicine_list.Rows.Fixed || row >= c1fg_medicine_list.Rows.Count)
+			{
+				return null;
+			}
+			return c1fg_medicine_list.Rows[row].UserData as DataRow;
+		}
+
+		// The unit and the way given are the checked button's caption, or the text entered beside
+		// "other" (その他).
+		private RadioButton[] pnl_unit_buttons()
+		{
+			return new RadioButton[] { rbtn_unit_mg, rbtn_unit_ml, rbtn_unit_tablet, rbtn_unit_packet, rbtn_unit_count, rbtn_unit_TANNI, rbtn_unit_drop, rbtn_unit_user };
+		}
+
+		private RadioButton[] pnl_admin_buttons()
+		{
+			return new RadioButton[] { rbtn_admin_PO, rbtn_admin_IM, rbtn_admin_IV, rbtn_admin_SC, rbtn_admin_IVH, rbtn_admin_eye, rbtn_admin_ear, rbtn_admin_nose, rbtn_admin_rectum, rbtn_admin_inhalant, rbtn_admin_patch, rbtn_admin_foreskin, rbtn_admin_vagina, rbtn_admin_external, rbtn_admin_user };
+		}
+
+		private static string checked_text(RadioButton[] buttons, RadioButton user, TextBox user_text)
+		{
+			foreach (RadioButton rbtn in buttons)
+			{
+				if (rbtn.Checked)
+				{
+					return rbtn == user ? user_text.Text.Trim() : rbtn.Text;
+				}
+			}
+			return "";
+		}
+
+		// Inserts the text after the box's selection, keeping the text before as the undo point (as an
+		// item clicked in the grids does).
+		private void insert_text(string text)
+		{
+			TextBox tbx = m_Tbx;
+			if (tbx == null)
+			{
+				return;
+			}
+			int selst = tbx.SelectionStart + tbx.SelectionLength;
+			int selft = ekarte_cale_class.get_font_size(tbx);
+			m_text_backup = tbx.Text;
+			m_backup_selst = selst;
+			m_backup_font_size = selft;
+			tbx.TextChanged -= OnTboxTextChanged;
+			tbx.Focus();
+			tbx.Text = tbx.Text.Insert(selst, text);
+			tbx.SelectionStart = selst + text.Length;
+			ekarte_cale_class.set_font_size(tbx, selft);
+			tbx.TextChanged += OnTboxTextChanged;
+			m_BtnUndo.Enabled = true;
+		}
+
+		// The pet's prescription set (as the treatment dialog saves it) goes into the box, a line an item.
+		private void insert_ps_set(int set_no)
+		{
+			DataTable dtbl = new DataTable();
+			try
+			{
+				using (SqlConnection conn = new SqlConnection(ModuleGlobal.gCON_DB_MAIN))
+				{
+					conn.Open();
+					SqlCommand cmd = conn.CreateCommand();
+					cmd.CommandText = KarteText.SqlSelectFrom + global::w.ac.i + KarteText.SqlPsSetItemsOfSet + global::w.ac.ob + KarteText.SqlPsSetOfPet;
+					cmd.Parameters.AddWithValue("@pet_id", m_PetId);
+					cmd.Parameters.AddWithValue("@set_no", set_no);
+					dtbl.Load(cmd.ExecuteReader());
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("処方セットを読み込めませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			if (dtbl.Rows.Count == 0)
+			{
+				MessageBox.Show("処方セット" + set_no.ToString() + "は登録されていません。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				return;
+			}
+			StringBuilder text = new StringBuilder();
+			foreach (DataRow dr in dtbl.Select(null, (string)global::g.kk.anrh()))
+			{
+				List<string> parts = new List<string>();
+				foreach (object column in new object[] { global::g.kk.ahbq(), global::g.kk.ahbr(), global::g.kk.ahbs(), global::g.kk.ahbt(), global::g.kk.ahcc(), global::g.kk.ahcf() })
+				{
+					string value = Convert.ToString(dr[(string)column]).Trim();
+					if (value != "")
+					{
+						parts.Add(value);
+					}
+				}
+				text.Append(string.Join(" ", parts.ToArray())).Append("\r\n");
+			}
+			insert_text(text.ToString());
 		}
 	}
 }
