@@ -1140,7 +1140,7 @@ namespace EvviZo
 		// The chosen medicine's page of the medicine database.
 		private void btn_detail_Click(object sender, EventArgs e)
 		{
-			if (m_dr_selected == null)
+			if (m_dr_selected == null || !m_dr_selected.Table.Columns.Contains(KarteText.ColDbNo))
 			{
 				MessageBox.Show("薬品を選択してください。", "薬品の詳細", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
@@ -1516,7 +1516,7 @@ namespace EvviZo
 		// The items of the pet's set, after the present ones.
 		private void AddPsSet(int set_no)
 		{
-			DataRow[] rows = m_dtPsSet.Columns.Count == 0 ? new DataRow[0] : m_dtPsSet.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no), (string)global::g.kk.anrh());
+			DataRow[] rows = m_dtPsSet.Columns.Count == 0 ? new DataRow[0] : m_dtPsSet.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no));
 			if (rows.Length == 0)
 			{
 				MessageBox.Show("処方セット" + Conversions.ToString(set_no) + "は登録されていません。", "処方セット", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
@@ -1533,7 +1533,10 @@ namespace EvviZo
 				DataRow dr = m_dtPsItems.NewRow();
 				foreach (object column in new object[] { global::g.kk.ypr(), global::g.kk.ahbq(), global::g.kk.ahbr(), global::g.kk.ahbs(), global::g.kk.ahbt(), global::g.kk.ahcc(), global::g.kk.ahcf(), global::g.kk.acnj(), global::g.kk.abqc() })
 				{
-					dr[(string)column] = source[(string)column];
+					if (source.Table.Columns.Contains((string)column))
+					{
+						dr[(string)column] = source[(string)column];
+					}
 				}
 				order++;
 				dr[(string)global::g.kk.anrh()] = order;

@@ -741,10 +741,10 @@ namespace EvviZo
 			}
 			if (amount != "")
 			{
-				amount += checked_text(pnl_unit_buttons(), rbtn_unit_user, tbx_medicine_unit_user);
+				amount += checked_text(unit_buttons(), rbtn_unit_user, tbx_medicine_unit_user);
 			}
 			string line = name;
-			foreach (string part in new string[] { amount, checked_text(pnl_admin_buttons(), rbtn_admin_user, tbx_admin_user) })
+			foreach (string part in new string[] { amount, checked_text(admin_buttons(), rbtn_admin_user, tbx_admin_user) })
 			{
 				if (part != "")
 				{
@@ -813,7 +813,7 @@ namespace EvviZo
 		private void lbl_medicine_zoom_Clicked(object sender, EventArgs e)
 		{
 			DataRow dr = selected_medicine();
-			if (dr == null)
+			if (dr == null || !dr.Table.Columns.Contains(KarteText.ColDbNo))
 			{
 				MessageBox.Show("薬品を選択してください。", "薬品の詳細", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
@@ -1028,12 +1028,12 @@ namespace EvviZo
 
 		// The unit and the way given are the checked button's caption, or the text entered beside
 		// "other" (その他).
-		private RadioButton[] pnl_unit_buttons()
+		private RadioButton[] unit_buttons()
 		{
 			return new RadioButton[] { rbtn_unit_mg, rbtn_unit_ml, rbtn_unit_tablet, rbtn_unit_packet, rbtn_unit_count, rbtn_unit_TANNI, rbtn_unit_drop, rbtn_unit_user };
 		}
 
-		private RadioButton[] pnl_admin_buttons()
+		private RadioButton[] admin_buttons()
 		{
 			return new RadioButton[] { rbtn_admin_PO, rbtn_admin_IM, rbtn_admin_IV, rbtn_admin_SC, rbtn_admin_IVH, rbtn_admin_eye, rbtn_admin_ear, rbtn_admin_nose, rbtn_admin_rectum, rbtn_admin_inhalant, rbtn_admin_patch, rbtn_admin_foreskin, rbtn_admin_vagina, rbtn_admin_external, rbtn_admin_user };
 		}
@@ -1100,12 +1100,13 @@ namespace EvviZo
 				return;
 			}
 			StringBuilder text = new StringBuilder();
-			foreach (DataRow dr in dtbl.Select(null, (string)global::g.kk.anrh()))
+			string order = (string)global::g.kk.anrh();
+			foreach (DataRow dr in dtbl.Select(null, dtbl.Columns.Contains(order) ? order : null))
 			{
 				List<string> parts = new List<string>();
 				foreach (object column in new object[] { global::g.kk.ahbq(), global::g.kk.ahbr(), global::g.kk.ahbs(), global::g.kk.ahbt(), global::g.kk.ahcc(), global::g.kk.ahcf() })
 				{
-					string value = Convert.ToString(dr[(string)column]).Trim();
+					string value = dtbl.Columns.Contains((string)column) ? Convert.ToString(dr[(string)column]).Trim() : "";
 					if (value != "")
 					{
 						parts.Add(value);
