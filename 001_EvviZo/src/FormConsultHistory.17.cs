@@ -144,7 +144,7 @@ namespace EvviZo
 					this.mzq.Columns.Add(modTacker.CLM_FIELD_5, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.mzq.Columns.Add(modTacker.CLM_IMAGE_FILE_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.mzq.Columns.Add(modTacker.CLM_IMAGE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.mzq.Columns.Add(modTacker.CLM_TREATMENT_MEMO, Type.GetType("System.Memo"));
+					this.mzq.Columns.Add(modTacker.CLM_TREATMENT_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.mzq.Columns.Add(modTacker.CLM_IMAGE_VIEW_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					// mzr gets the same column layout as mzq but no rows; both tables are built
 					// once and then only cleared on later calls, so the grid keeps binding to the

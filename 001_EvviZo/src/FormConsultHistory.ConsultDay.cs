@@ -32,7 +32,8 @@ namespace EvviZo
 		// Reads the pet's karte and shows the day: the consult of the day alone, or with the consults
 		// before it (dispHistoryRadio), newest first. The tables of the consults shown (SOAP, treatment,
 		// exams, comments, prevention) are read on one connection, the exam lists show them, and each
-		// consult is drawn by wq for the screen (not for print).
+		// consult is drawn by wq for the screen (not for print); a failure in reading or drawing is
+		// told in a message.
 		private void F(int petId, string date)
 		{
 			ekarteConsultDateLabel.Text = date;
@@ -74,43 +75,22 @@ namespace EvviZo
 					__n7902699be42c8a8e46fbbb45(command);
 					W(command);
 				}
+				FillListGrid(fkGrid, mvi);
+				FillListGrid(nkGrid, mvk);
+				FillListGrid(nyGrid, mvm);
+				FillListGrid(bkGrid, mvq);
+				wtn();
+				StringBuilder karte = new StringBuilder();
+				foreach (int historyId in shown)
+				{
+					karte.Append(wq(historyId, false));
+				}
+				dailyWebBrowser.DocumentText = karte.ToString();
 			}
 			catch (Exception ex)
 			{
 				MessageBox.Show(ex.Message);
-				return;
 			}
-			FillListGrid(fkGrid, mvi);
-			FillListGrid(nkGrid, mvk);
-			FillListGrid(nyGrid, mvm);
-			FillListGrid(bkGrid, mvq);
-			wtn();
-			StringBuilder karte = new StringBuilder();
-			foreach (int historyId in shown)
-			{
-				karte.Append(wq(historyId, false));
-			}
-			dailyWebBrowser.DocumentText = karte.ToString();
-		}
-
-		// The prints of a vaccine or filaria record (certificate setting, label, consult certificate,
-		// memo) offered under its print button; the one chosen goes to the record's print with its
-		// print kind (mxi, mxk, mxj, mxl).
-		private void ShowPreventionPrintMenu(Control button, Action<string> print)
-		{
-			if (preventionPrintMenu != null)
-			{
-				preventionPrintMenu.Dispose();
-			}
-			preventionPrintMenu = new ContextMenuStrip();
-			string[] kinds = new string[] { mxi, mxk, mxj, mxl };
-			string[] captions = new string[] { "証明書設定", "ラベル印刷", "診察証明書", "メモ" };
-			for (int i = 0; i < kinds.Length; i++)
-			{
-				string kind = kinds[i];
-				preventionPrintMenu.Items.Add(captions[i]).Click += (sender, e) => print(kind);
-			}
-			preventionPrintMenu.Show(button, new System.Drawing.Point(0, button.Height));
 		}
 
 		// Enters a new comment on its day's consult (made when the day has none).

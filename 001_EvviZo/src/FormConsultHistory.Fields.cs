@@ -21,7 +21,6 @@ namespace EvviZo
 		private bool muo;
 		private w.x CurrentKarte;
 		private System.Windows.Forms.ContextMenuStrip mxb;
-		private System.Windows.Forms.ContextMenuStrip preventionPrintMenu;
 		private System.Data.DataTable muu = new System.Data.DataTable();
 		private System.Data.DataTable mvc = new System.Data.DataTable();
 		private System.Windows.Forms.WebBrowser mxh;
@@ -124,7 +123,10 @@ namespace EvviZo
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
 		internal w.a Settings;
-		// The drawing pieces read the karte's templates (mzl) and its SOAP rows (myl) under these names.
+		// The drawing pieces (.17.Designer.cs) read the karte's templates (mzl) and the day's tables
+		// under these names: the SOAP (myl, read by a), the medical record (mym, wq), the comments
+		// (mwv), the other exams (myo, nak) and the treatment (myp, x); the SOAP's and the comment's
+		// headings carry the record kinds mxm and mxn, as FormConsultHistory2's x and wvh write them.
 		private System.Data.DataTable TemplateTable { get { return mzl; } }
 		private System.Delegate myf;
 		private C1.Win.C1FlexGrid.C1FlexGrid mwz;
@@ -135,16 +137,16 @@ namespace EvviZo
 		private string mzd;
 		private string mzj;
 		private System.Data.DataTable ConsultItemTable { get { return myl; } }
-		private System.Data.DataTable ConsultSummaryTable;
+		private System.Data.DataTable ConsultSummaryTable { get { return mym; } }
 		private string MultiRecordPrefix;
 		private string BlockMarkerC;
 		private string SingleRecordPrefix;
-		private System.Data.DataTable ConsultDetailTable;
-		private string BlockMarkerA;
-		private string BlockMarkerB;
-		private System.Data.DataTable ConsultAttachmentTable;
+		private System.Data.DataTable ConsultDetailTable { get { return mwv; } }
+		private string BlockMarkerA { get { return mxm; } }
+		private string BlockMarkerB { get { return mxn; } }
+		private System.Data.DataTable ConsultAttachmentTable { get { return myo; } }
 		private string BlockMarkerD;
-		private System.Data.DataTable ConsultNoteTable;
+		private System.Data.DataTable ConsultNoteTable { get { return myp; } }
 		private string BlockMarkerE;
 		private DropDownSelectDate muv;
 		private bool muc;

@@ -345,6 +345,8 @@ namespace EvviZo
 
 		private void DropDownClosed(object sender, FormClosedEventArgs e)
 		{
+			// CallCommand offers the same list as the output button's wx.
+			__n6b86b273ff34fce19d6b804e(sender, e);
 		}
 
 		private void FormClosed_selectedDayNomi(object sender, FormClosingEventArgs e)
@@ -389,6 +391,7 @@ namespace EvviZo
 
 		private void GridByoto_Clicked(object sender, EventArgs e)
 		{
+			c1FlexGridByoto_SelChange(sender, e);
 		}
 
 		private void GridRep_Clicked(object sender, EventArgs e)
@@ -704,6 +707,11 @@ namespace EvviZo
 			else if (radio == ekarteImgDataMovieRadio)
 			{
 				p(Texts.InfoMov);
+			}
+			// The image list (画像一覧) of the pet is read again.
+			if (mta != null)
+			{
+				DispImageGrid(mta.w);
 			}
 		}
 
@@ -1201,28 +1209,6 @@ namespace EvviZo
 		{
 		}
 
-		private void vaPrintButton_Click(object sender, EventArgs e)
-		{
-			int code = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(vaPrintButton.Tag);
-			ShowPreventionPrintMenu(vaPrintButton, kind => createVaccinePrint(kind, code));
-		}
-
-		private void vaDelButton_Click(object sender, EventArgs e)
-		{
-			RemoveHistoryItem((string)global::g.kk.andl(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
-		}
-
-		private void fiPrintButton_Click(object sender, EventArgs e)
-		{
-			int code = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(fiPrintButton.Tag);
-			ShowPreventionPrintMenu(fiPrintButton, kind => createFilariaPrint(kind, code));
-		}
-
-		private void fiDelButton_Click(object sender, EventArgs e)
-		{
-			RemoveHistoryItem((string)global::g.kk.anpv(), Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
-		}
-
 		private void vaNewDropDownButton_MouseClick(object sender, MouseEventArgs e)
 		{
 			DropDownSelectDataNonePvnt dropDown = new DropDownSelectDataNonePvnt(vaNewDropDownButton.PointToScreen(new System.Drawing.Point(-1, vaNewDropDownButton.Height - 2)), "");
@@ -1343,7 +1329,67 @@ namespace EvviZo
 
 		private void yf(object sender, EventArgs e)
 		{
-			OnWebBrowserElementClick(sender, e);
+			// A link of a record's heading on the karte's page (nak joins it): a() wrote the link
+			// (mxi, mxk, mxj, mxl), the record's kind (mxm ... mxw) and the record's id before the
+			// heading; the kind's dispatcher does the link's job for the record.
+			HtmlElement element = sender as HtmlElement;
+			if (element == null)
+			{
+				return;
+			}
+			string[] tag = Microsoft.VisualBasic.Strings.Split(element.GetAttribute(ConstantData.HTML_Element_Sendmessage), (string)global::g.kk.aazi(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
+			int id;
+			if (tag.Length < 3 || !int.TryParse(tag[2], out id))
+			{
+				return;
+			}
+			string link = tag[0];
+			string kind = tag[1];
+			if (kind == mxm)
+			{
+				y(link, id);
+			}
+			else if (kind == mxn)
+			{
+				t(link, id);
+			}
+			else if (kind == mxo)
+			{
+				// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
+				wvt(link, id, wqv());
+			}
+			else if (kind == mxp)
+			{
+				v(link, id);
+			}
+			else if (kind == mxq)
+			{
+				G(link, id);
+			}
+			else if (kind == mxr)
+			{
+				H(link, id);
+			}
+			else if (kind == mxs)
+			{
+				r(link, id);
+			}
+			else if (kind == mxt)
+			{
+				q(link, id);
+			}
+			else if (kind == mxu)
+			{
+				K(link, id);
+			}
+			else if (kind == mxv)
+			{
+				s(link, id);
+			}
+			else if (kind == mxw)
+			{
+				d(link, id);
+			}
 		}
 
 		private void yg(object sender, EventArgs e)
@@ -1411,6 +1457,8 @@ namespace EvviZo
 
 		private void G(object sender, FormClosedEventArgs e)
 		{
+			// The filaria list may have changed records: the day shown is read again.
+			wqk();
 		}
 
 		private void H(object sender, FormClosingEventArgs e)
@@ -1440,6 +1488,24 @@ namespace EvviZo
 
 		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosedEventArgs e)
 		{
+			// The choice of the output button's list (wx; DropDownItems hands back the key's last
+			// character): the first puts the karte out at once, as the button itself does; the
+			// second asks for the consult day first, whose calendar hands it on (t).
+			DropDownItems items = (DropDownItems)sender;
+			string choice = items.ret;
+			System.Drawing.Point location = items.Location;
+			items.Dispose();
+			if (choice == Microsoft.VisualBasic.Strings.Right((string)global::g.kk.zaf(), 1))
+			{
+				o();
+			}
+			else if (choice == Microsoft.VisualBasic.Strings.Right((string)global::g.kk.zag(), 1))
+			{
+				FormSelectConsultDay selectDay = new FormSelectConsultDay();
+				selectDay.Location = location;
+				selectDay.FormClosed += t;
+				selectDay.Show();
+			}
 		}
 
 		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosingEventArgs e)
@@ -1464,10 +1530,16 @@ namespace EvviZo
 
 		private void b(object sender, FormClosingEventArgs e)
 		{
+			// The vaccine dialog's closing, as the other records' dialogs' (FilariaAddEdit_FormClosing):
+			// the vaccine is saved and its certificate offered.
+			ShowVaccineCertificate((DialogVaccineAddEdit)sender);
 		}
 
 		private void q(object sender, FormClosingEventArgs e)
 		{
+			// The vaccine dialog's closing, as the other records' dialogs' (FilariaAddEdit_FormClosing):
+			// the vaccine is saved and its certificate offered.
+			ShowVaccineCertificate((DialogVaccineAddEdit)sender);
 		}
 
 		private void r(object sender, FormClosingEventArgs e)
@@ -1482,6 +1554,8 @@ namespace EvviZo
 
 		private void h(object sender, FormClosedEventArgs e)
 		{
+			// The vaccine list may have changed records: the day shown is read again.
+			wqk();
 		}
 
 		private void __n2c624232cdd221771294dfbb(object sender, FormClosingEventArgs e)

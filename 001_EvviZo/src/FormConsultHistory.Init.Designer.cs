@@ -491,14 +491,6 @@ namespace EvviZo
 		private DropDownButton vaNewDropDownButton;
 		private DropDownButton nomiDropDownButton;
 		private DropDownButton fiDropDownButton;
-		private Button vaEditButton;
-		private Button vaPrintButton;
-		private Button vaDelButton;
-		private Button fiEditButton;
-		private Button fiShowButton;
-		private Button fiReloadButton;
-		private Button fiPrintButton;
-		private Button fiDelButton;
 		private Panel imageDataPanel;
 		private Panel imageDataPanelC;
 		private Panel imageDataPagePanel;
@@ -1095,14 +1087,6 @@ namespace EvviZo
 			vaNewDropDownButton = new DropDownButton();
 			nomiDropDownButton = new DropDownButton();
 			fiDropDownButton = new DropDownButton();
-			vaEditButton = new Button();
-			vaPrintButton = new Button();
-			vaDelButton = new Button();
-			fiEditButton = new Button();
-			fiShowButton = new Button();
-			fiReloadButton = new Button();
-			fiPrintButton = new Button();
-			fiDelButton = new Button();
 			imageDataPanel = new Panel();
 			FooterPanel2 = new Panel();
 			SaveButton2 = new Button();
@@ -3036,6 +3020,7 @@ namespace EvviZo
 			lue.Location = new Point(666, 3000);
 			lue.Name = "HistoryButton9";
 			lue.Size = new Size(90, 26);
+			lue.Text = "コメント";
 			lue.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel27
@@ -4244,7 +4229,7 @@ namespace EvviZo
 			ButtonAairy.Location = new Point(966, 4292);
 			ButtonAairy.Name = "ButtonAairy";
 			ButtonAairy.Size = new Size(90, 26);
-			ButtonAairy.Text = "";
+			ButtonAairy.Text = "アレルギー";
 			ButtonAairy.UseVisualStyleBackColor = true;
 			// 
 			// ButtonKirokuKakunin
@@ -4824,7 +4809,7 @@ namespace EvviZo
 			withEventsField_BLastDayCheck.Location = new Point(326, 5256);
 			withEventsField_BLastDayCheck.Name = "BLastDayCheck";
 			withEventsField_BLastDayCheck.Size = new Size(90, 26);
-			withEventsField_BLastDayCheck.Text = "最終来院日";
+			withEventsField_BLastDayCheck.Text = "基本情報";
 			withEventsField_BLastDayCheck.UseVisualStyleBackColor = true;
 			// 
 			// Label5
@@ -4875,7 +4860,7 @@ namespace EvviZo
 			withEventsField_BSetSickName.Location = new Point(1124, 5256);
 			withEventsField_BSetSickName.Name = "BSetSickName";
 			withEventsField_BSetSickName.Size = new Size(90, 26);
-			withEventsField_BSetSickName.Text = "病名設定";
+			withEventsField_BSetSickName.Text = "問診";
 			withEventsField_BSetSickName.UseVisualStyleBackColor = true;
 			// 
 			// SickName
@@ -5011,78 +4996,6 @@ namespace EvviZo
 			fiDropDownButton.Text = "新規";
 			fiDropDownButton.UseVisualStyleBackColor = true;
 			fiDropDownButton.MouseClick += fiDropDownButton_MouseClick;
-			// 
-			// vaEditButton
-			// 
-			vaEditButton.Location = new Point(1124, 5628);
-			vaEditButton.Name = "vaEditButton";
-			vaEditButton.Size = new Size(90, 26);
-			vaEditButton.Text = "編集";
-			vaEditButton.UseVisualStyleBackColor = true;
-			vaEditButton.Click += VaccineEdit_Click;
-			// 
-			// vaPrintButton
-			// 
-			vaPrintButton.Location = new Point(1220, 5628);
-			vaPrintButton.Name = "vaPrintButton";
-			vaPrintButton.Size = new Size(90, 26);
-			vaPrintButton.Text = "印刷";
-			vaPrintButton.UseVisualStyleBackColor = true;
-			vaPrintButton.Click += vaPrintButton_Click;
-			// 
-			// vaDelButton
-			// 
-			vaDelButton.Location = new Point(1316, 5628);
-			vaDelButton.Name = "vaDelButton";
-			vaDelButton.Size = new Size(90, 26);
-			vaDelButton.Text = "削除";
-			vaDelButton.UseVisualStyleBackColor = true;
-			vaDelButton.Click += vaDelButton_Click;
-			// 
-			// fiEditButton
-			// 
-			fiEditButton.Location = new Point(1412, 5628);
-			fiEditButton.Name = "fiEditButton";
-			fiEditButton.Size = new Size(90, 26);
-			fiEditButton.Text = "編集";
-			fiEditButton.UseVisualStyleBackColor = true;
-			fiEditButton.Click += FilariaEdit_Click;
-			// 
-			// fiShowButton
-			// 
-			fiShowButton.Location = new Point(1508, 5628);
-			fiShowButton.Name = "fiShowButton";
-			fiShowButton.Size = new Size(90, 26);
-			fiShowButton.Text = "表示";
-			fiShowButton.UseVisualStyleBackColor = true;
-			fiShowButton.Click += FilariaShow_Click;
-			// 
-			// fiReloadButton
-			// 
-			fiReloadButton.Location = new Point(1604, 5628);
-			fiReloadButton.Name = "fiReloadButton";
-			fiReloadButton.Size = new Size(90, 26);
-			fiReloadButton.Text = "再表示";
-			fiReloadButton.UseVisualStyleBackColor = true;
-			fiReloadButton.Click += FilariaReload_Click;
-			// 
-			// fiPrintButton
-			// 
-			fiPrintButton.Location = new Point(1700, 5628);
-			fiPrintButton.Name = "fiPrintButton";
-			fiPrintButton.Size = new Size(90, 26);
-			fiPrintButton.Text = "印刷";
-			fiPrintButton.UseVisualStyleBackColor = true;
-			fiPrintButton.Click += fiPrintButton_Click;
-			// 
-			// fiDelButton
-			// 
-			fiDelButton.Location = new Point(1796, 5628);
-			fiDelButton.Name = "fiDelButton";
-			fiDelButton.Size = new Size(90, 26);
-			fiDelButton.Text = "削除";
-			fiDelButton.UseVisualStyleBackColor = true;
-			fiDelButton.Click += fiDelButton_Click;
 			// 
 			// imageDataPanel
 			// 
@@ -5351,6 +5264,7 @@ namespace EvviZo
 			mxh.Location = new Point(8, 6062);
 			mxh.Name = "mxh";
 			mxh.Size = new Size(480, 320);
+			mxh.DocumentCompleted += OnWebBrowserDocumentCompleted;
 			// 
 			// sizerLight
 			// 
@@ -5757,14 +5671,6 @@ namespace EvviZo
 			Controls.Add(vaNewDropDownButton);
 			Controls.Add(nomiDropDownButton);
 			Controls.Add(fiDropDownButton);
-			Controls.Add(vaEditButton);
-			Controls.Add(vaPrintButton);
-			Controls.Add(vaDelButton);
-			Controls.Add(fiEditButton);
-			Controls.Add(fiShowButton);
-			Controls.Add(fiReloadButton);
-			Controls.Add(fiPrintButton);
-			Controls.Add(fiDelButton);
 			Controls.Add(imageDataPanel);
 			Controls.Add(datetimeGrid);
 			Controls.Add(oneGrid);

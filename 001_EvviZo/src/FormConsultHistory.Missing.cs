@@ -41,10 +41,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
 		}
 
-		// .15.cs:130
+		// .15.cs:130: wvt's delete is wuk's (FormConsultHistory2)
 		private void __n7902699be42c8a8e46fbbb45(int p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.__n7902699be42c8a8e46fbbb45");
+			P(p0);
 		}
 
 		// .14.Designer.cs:515
@@ -110,7 +110,36 @@ namespace EvviZo
 		// .15.cs:148, .15.cs:178, .15.cs:208, .15.cs:238
 		private void a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			// The label print of the record (mxk), as .9.cs's and .10.cs's dispatchers have it.
+			switch (p0)
+			{
+				case ConsultTypeEnum.Vac:
+					printVaccineLabel(p1);
+					break;
+				case ConsultTypeEnum.Fila:
+					printFilariaLabel(p1);
+					break;
+				case ConsultTypeEnum.Nomi:
+					printNomiLabel(p1);
+					break;
+				case ConsultTypeEnum.Kyoken:
+					printKyotuLabel(p1);
+					break;
+				case ConsultTypeEnum.FilaExam:
+					ww(p1);
+					break;
+				case ConsultTypeEnum.NekoExam:
+					wg(p1);
+					break;
+				case ConsultTypeEnum.NyoExam:
+					w7(p1);
+					break;
+				case ConsultTypeEnum.BenExam:
+					w8(p1);
+					break;
+				default:
+					throw new NotSupportedException("FormConsultHistory.a");
+			}
 		}
 
 		// .16.cs:658
@@ -339,22 +368,22 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.DispRegDatetime");
 		}
 
-		// .8.cs:620
+		// .8.cs:620 (yf's copy OnWebBrowserElementClick): the filaria's links go to its dispatcher K
 		private void ExecuteCeiteDisp(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.ExecuteCeiteDisp");
+			K(p0, p1);
 		}
 
-		// .8.cs:608
+		// .8.cs:608 (yf's copy OnWebBrowserElementClick): the urine exam's links go to its dispatcher H
 		private void ExecuteCreateXray(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.ExecuteCreateXray");
+			H(p0, p1);
 		}
 
-		// .8.cs:624
+		// .8.cs:624 (yf's copy OnWebBrowserElementClick): the flea's links go to its dispatcher s
 		private void ExecuteHoukaDisp(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.ExecuteHoukaDisp");
+			s(p0, p1);
 		}
 
 		// .10.cs:700
@@ -363,22 +392,22 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.executeMemo");
 		}
 
-		// .8.cs:616
+		// .8.cs:616 (yf's copy OnWebBrowserElementClick): the vaccine's links go to its dispatcher q
 		private void ExecutePlanDisp(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.ExecutePlanDisp");
+			q(p0, p1);
 		}
 
-		// .8.cs:628
+		// .8.cs:628 (yf's copy OnWebBrowserElementClick): the rabies's links go to its dispatcher d
 		private void ExecuteSaison(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.ExecuteSaison");
+			d(p0, p1);
 		}
 
-		// .8.cs:612
+		// .8.cs:612 (yf's copy OnWebBrowserElementClick): the stool exam's links go to its dispatcher r
 		private void ExecuteWebKarte(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.ExecuteWebKarte");
+			r(p0, p1);
 		}
 
 		// .7.Designer.cs:1036
@@ -559,28 +588,28 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.MakeNyoSubReport");
 		}
 
-		// .8.cs:604
+		// .8.cs:604 (yf's copy OnWebBrowserElementClick): the cat exam's links go to its dispatcher G
 		private void MovejpgPageScroll(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.MovejpgPageScroll");
+			G(p0, p1);
 		}
 
-		// .8.cs:600
+		// .8.cs:600 (yf's copy OnWebBrowserElementClick): the filaria exam's links go to its dispatcher v
 		private void MovejpgPageScrollEx(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.MovejpgPageScrollEx");
+			v(p0, p1);
 		}
 
-		// .8.cs:592
+		// .8.cs:592 (yf's copy OnWebBrowserElementClick): the comment's links go to its dispatcher t
 		private void MoveWebPageScroll(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.MoveWebPageScroll");
+			t(p0, p1);
 		}
 
-		// .8.cs:588
+		// .8.cs:588 (yf's copy OnWebBrowserElementClick): the SOAP's links go to its dispatcher y
 		private void MovewebPageScrollEx(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.MovewebPageScrollEx");
+			y(p0, p1);
 		}
 
 		// .12.cs:319
@@ -592,7 +621,7 @@ namespace EvviZo
 		// .14.Designer.cs:759
 		private C1.C1Report.C1Report nak(string p0, EvviZo.DialogPrintSettingCertiNyoBen p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.nak");
+			return MakeExamDataReport(p0, p1);
 		}
 
 		// .9.cs:853
@@ -649,10 +678,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.printMainLogic");
 		}
 
-		// .15.cs:124
+		// .15.cs:124: wvt's edit is wuk's (FormConsultHistory2)
 		private void Q(int p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.Q");
+			c(p0, p1);
 		}
 
 		// .10.cs:688
@@ -676,7 +705,8 @@ namespace EvviZo
 		// .8.cs:596
 		private object RetrieveExaminationEvent()
 		{
-			throw new NotSupportedException("FormConsultHistory.RetrieveExaminationEvent");
+			// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
+			return wqv();
 		}
 
 		// .17.cs:410
@@ -740,10 +770,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.updateESpecCommand");
 		}
 
-		// .8.cs:596
+		// .8.cs:596 (yf's copy OnWebBrowserElementClick): the blood exam's links go to its dispatcher wvt
 		private void UpdateImageJpgLoad(string p0, int p1, object p2)
 		{
-			throw new NotSupportedException("FormConsultHistory.UpdateImageJpgLoad");
+			wvt(p0, p1, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p2));
 		}
 
 		// .10.cs:703, .10.cs:708
@@ -788,16 +818,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.w1cc");
 		}
 
-		// .15.cs:250
+		// .15.cs:250: r's link is wvi's (.9.cs)
 		private void w5(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.w5");
+			wG(p0);
 		}
 
-		// .15.cs:160
+		// .15.cs:160: v's link is wva's (.9.cs)
 		private void w6(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.w6");
+			wx(p0);
 		}
 
 		// .8.Designer.cs:463, .8.Designer.cs:616
@@ -828,16 +858,16 @@ namespace EvviZo
 			}
 		}
 
-		// .15.cs:220
+		// .15.cs:220: H's link is wvg's (.9.cs)
 		private void wB(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wB");
+			wh(p0);
 		}
 
-		// .15.cs:376
+		// .15.cs:376: d's link is createKyotuPrint's (.10.cs)
 		private void wC(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wC");
+			exportMemoKyoken(p0);
 		}
 
 		// .15.cs:118
@@ -846,28 +876,28 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wD");
 		}
 
-		// .15.cs:358
+		// .15.cs:358: d's link is createKyotuPrint's (.10.cs)
 		private void wE(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wE");
+			vaccineCertificateSettingToolStripMenuItem2(p0);
 		}
 
-		// .15.cs:370
+		// .15.cs:370: d's link is createKyotuPrint's (.10.cs)
 		private void wf(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wf");
+			exportConsultCertificateKyoken(p0);
 		}
 
-		// .15.cs:274
+		// .15.cs:274: q's link is createVaccinePrint's (.10.cs)
 		private void wH(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wH");
+			vaccineCertificateSettingToolStripMenuItem1(p0);
 		}
 
-		// .15.cs:316
+		// .15.cs:316: K's link is createFilariaPrint's (.10.cs)
 		private void wI(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wI");
+			exportConsultCertificateFilaria(p0);
 		}
 
 		// .15.cs:431
@@ -888,22 +918,22 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.willShowNomiData");
 		}
 
-		// .15.cs:304
+		// .15.cs:304: K's link is createFilariaPrint's (.10.cs)
 		private void wK(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wK");
+			filariaCertificateSettingToolStripMenuItem(p0);
 		}
 
-		// .15.cs:346
+		// .15.cs:346: s's link is createNomiPrint's (.10.cs)
 		private void wk(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wk");
+			exportMemoNomi(p0);
 		}
 
-		// .15.cs:214
+		// .15.cs:214: H's link is wvg's (.9.cs)
 		private void wL(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wL");
+			wW(p0);
 		}
 
 		// .15.cs:588
@@ -912,16 +942,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wm");
 		}
 
-		// .15.cs:340
+		// .15.cs:340: s's link is createNomiPrint's (.10.cs)
 		private void wn(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wn");
+			exportConsultCertificateNomi(p0);
 		}
 
-		// .15.cs:190
+		// .15.cs:190: G's link is wvd's (.9.cs)
 		private void wO(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wO");
+			wb(p0);
 		}
 
 		// .15.cs:262
@@ -936,16 +966,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.WorksheetScrollLast");
 		}
 
-		// .15.cs:594
+		// .15.cs:594: t's delete is wuz's (FormConsultHistory2)
 		private void wP(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wP");
+			l(p0);
 		}
 
-		// .15.cs:286
+		// .15.cs:286: q's link is createVaccinePrint's (.10.cs)
 		private void wp(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wp");
+			exportConsultCertificate(p0);
 		}
 
 		// .15.Designer.cs:24
@@ -1008,10 +1038,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .9.cs:274, .9.cs:422, .9.cs:527, .9.cs:626
+		// .9.cs:274, .9.cs:422, .9.cs:527, .9.cs:626: the memo of a record, as exportMemoMainLogic (.10.cs) puts it out for the same keys
 		private void wq(string p0, string p1, int p2)
 		{
-			throw new NotSupportedException("FormConsultHistory.wq");
+			exportMemoMainLogic(p0, p1, p2);
 		}
 
 		// .9.cs:253
@@ -1063,10 +1093,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wqw");
 		}
 
-		// .15.cs:154
+		// .15.cs:154: v's link is wva's (.9.cs)
 		private void wR(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wR");
+			w9(p0);
 		}
 
 		// .9.designer.cs:209
@@ -1105,10 +1135,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wso");
 		}
 
-		// .15.cs:184
+		// .15.cs:184: G's link is wvd's (.9.cs)
 		private void wT(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wT");
+			wF(p0);
 		}
 
 		// .12.cs:467, .12.cs:488
@@ -1140,10 +1170,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wtu");
 		}
 
-		// .15.cs:244
+		// .15.cs:244: r's link is wvi's (.9.cs)
 		private void wU(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wU");
+			wv(p0);
 		}
 
 		// .15.cs:548
@@ -1236,16 +1266,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wwe");
 		}
 
-		// .15.cs:322
+		// .15.cs:322: K's link is createFilariaPrint's (.10.cs)
 		private void wY(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wY");
+			exportMemoFilaria(p0);
 		}
 
-		// .15.cs:292
+		// .15.cs:292: q's link is createVaccinePrint's (.10.cs)
 		private void wZ(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wZ");
+			exportMemo_VaccineV2(p0);
 		}
 
 		// .14.cs:530, .9.cs:789

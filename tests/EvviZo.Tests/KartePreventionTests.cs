@@ -166,8 +166,6 @@ namespace EvviZo.Tests.Jobs
 		[InlineData("nkDelButton_Click", "nkDelButton")]
 		[InlineData("nyDelButton_Click", "nyDelButton")]
 		[InlineData("bkDelButton_Click", "bkDelButton")]
-		[InlineData("vaDelButton_Click", "vaDelButton")]
-		[InlineData("fiDelButton_Click", "fiDelButton")]
 		public void DeleteStopsAtTheItemTable(string handler, string button)
 		{
 			FormConsultHistory karte = OpenKarte();
@@ -178,39 +176,18 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}
 	
-		// Vaccine and filaria edit and show ask for the licence first, as do the prints chosen on
-		// their print menus; refused, no dialog of theirs opens.
+		// The links of a vaccine's and a filaria record's heading on the karte's page (certificate
+		// setting, consult certificate, memo) ask for the licence first; refused, no dialog of theirs
+		// opens.
 		[Theory]
-		[InlineData("vaEditButton", -1)]
-		[InlineData("fiEditButton", -1)]
-		[InlineData("fiShowButton", -1)]
-		[InlineData("vaPrintButton", 0)]
-		[InlineData("fiPrintButton", 3)]
-		public void VaccineAndFilariaAskForTheLicence(string button, int printItem)
+		[InlineData("mxi", "mxt")]
+		[InlineData("mxj", "mxt")]
+		[InlineData("mxi", "mxu")]
+		[InlineData("mxl", "mxu")]
+		public void VaccineAndFilariaLinksAskForTheLicence(string link, string kind)
 		{
 			FormConsultHistory karte = OpenKarte();
-			Control control = (Control)Reflect.Get(karte, button);
-			control.Tag = 3;
-			using (ModalCloser closer = new ModalCloser())
-			{
-				Reflect.Press(control);
-				if (printItem >= 0)
-				{
-					ContextMenuStrip menu = (ContextMenuStrip)Reflect.Get(karte, "preventionPrintMenu");
-					Assert.Equal(4, menu.Items.Count);
-					menu.Items[printItem].PerformClick();
-				}
-
-				Assert.Equal(new[] { "MessageBoxForm" }, closer.Seen.Select(f => f.GetType().Name));
-			}
-		}
-
-		// The filaria reload reads the pet's filaria records, whose table is in w.ac.
-		[Fact]
-		public void FilariaReloadStopsAtItsTable()
-		{
-			FormConsultHistory karte = OpenKarte();
-			Assert.Equal(new[] { Reflect.WacStop }, Run(() => Reflect.Press(Reflect.Get(karte, "fiReloadButton"))));
+			Assert.Equal(new[] { "MessageBoxForm" }, KarteRecordTests.ClickLink(karte, link, kind, 3).Select(f => f.GetType().Name));
 		}
 	}
 }
