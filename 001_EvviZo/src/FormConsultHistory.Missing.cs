@@ -172,10 +172,11 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .9.cs:245, .9.cs:264, .9.cs:395, .9.cs:414
+		// .9.cs:245, .9.cs:264, .9.cs:395, .9.cs:414: the record's check before its links' jobs, which
+		// CheckRequestState (.16.Designer.cs) holds
 		private bool a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			return CheckRequestState(p0, p1, ref p2);
 		}
 
 		// .15.Designer.cs:167
