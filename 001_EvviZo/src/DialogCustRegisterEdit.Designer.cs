@@ -2650,6 +2650,7 @@ namespace EvviZo
 
         private string GetStringFromReg(string valueName, string defaultValue)
         {
+            this.registry_base_key = global::w.ac.REG_PATH;
             string keyName = this.registry_base_key + (string) global::g.kk.abon();
             object value = Registry.GetValue(keyName, valueName, defaultValue);
             return (value != null) ? value.ToString() : defaultValue;
@@ -2657,6 +2658,7 @@ namespace EvviZo
 
         private void SetStrToReg(string valueName, string value)
         {
+            this.registry_base_key = global::w.ac.REG_PATH;
             string keyName = this.registry_base_key + (string) global::g.kk.abon();
             Registry.SetValue(keyName, valueName, value);
         }

@@ -61,7 +61,6 @@ namespace EvviZo
         {
             this.ElementDef = new List<string[]>();
             this.address_list_table = new DataTable();
-            this.registry_base_key = global::w.ac.REG_PATH;
             this.Load += new EventHandler(this.DialogCustRegisterEdit_Load);
             this.FormClosing += new FormClosingEventHandler(this.DialogCustRegisterEdit_FormClosing);
             this.InitializeComponent();
@@ -1084,6 +1083,7 @@ namespace EvviZo
             this.cbx_contain_pref_searchresult.Name = "cbx_contain_pref_searchresult";
             this.cbx_contain_pref_searchresult.Text = "都道府県名を含める";
             this.cbx_contain_pref_searchresult.UseVisualStyleBackColor = true;
+            this.cbx_contain_pref_searchresult.Checked = true;
             this.cbx_contain_pref_searchresult.TabIndex = 75;
             //
             // btn_cancel_searchresult
@@ -1124,6 +1124,7 @@ namespace EvviZo
             this.cbx_contain_pref_samelist.Name = "cbx_contain_pref_samelist";
             this.cbx_contain_pref_samelist.Text = "都道府県名を含める";
             this.cbx_contain_pref_samelist.UseVisualStyleBackColor = true;
+            this.cbx_contain_pref_samelist.Checked = true;
             this.cbx_contain_pref_samelist.TabIndex = 80;
             //
             // btn_cancel_samepostcode
@@ -1182,6 +1183,7 @@ namespace EvviZo
             this.cbx_contain_prefname.Name = "cbx_contain_prefname";
             this.cbx_contain_prefname.Text = "都道府県名を含める";
             this.cbx_contain_prefname.UseVisualStyleBackColor = true;
+            this.cbx_contain_prefname.Checked = true;
             this.cbx_contain_prefname.TabIndex = 87;
             //
             // btn_delete_address
@@ -1202,6 +1204,13 @@ namespace EvviZo
             //
             // cbbx_prefname
             //
+            this.cbbx_prefname.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+            this.cbbx_prefname.Items.AddRange(new object[] {
+                "北海道", "青森県", "岩手県", "宮城県", "秋田県", "山形県", "福島県", "茨城県", "栃木県", "群馬県",
+                "埼玉県", "千葉県", "東京都", "神奈川県", "新潟県", "富山県", "石川県", "福井県", "山梨県", "長野県",
+                "岐阜県", "静岡県", "愛知県", "三重県", "滋賀県", "京都府", "大阪府", "兵庫県", "奈良県", "和歌山県",
+                "鳥取県", "島根県", "岡山県", "広島県", "山口県", "徳島県", "香川県", "愛媛県", "高知県", "福岡県",
+                "佐賀県", "長崎県", "熊本県", "大分県", "宮崎県", "鹿児島県", "沖縄県"});
             this.cbbx_prefname.Location = new System.Drawing.Point(364, 1411);
             this.cbbx_prefname.Size = new System.Drawing.Size(120, 23);
             this.cbbx_prefname.Name = "cbbx_prefname";
@@ -2418,10 +2427,19 @@ namespace EvviZo
             return global::w.e.GetByteSizeFromString(this.tbx_owner_name.Text) <= 40;
         }
 
+        // 名前を消したら、そのふりがなも消す（読みは IME の変換で足されていくだけなので）
+        private void ClearKanaOfEmptyName(TextBox name, TextBox kana)
+        {
+            if (name.TextLength == 0)
+            {
+                kana.Text = "";
+            }
+        }
+
         private void tbx_custname_family_Enter(object sender, EventArgs e) { this.SetFocusColor(sender, e); }
         private void tbx_custname_family_Leave(object sender, EventArgs e) { this.SetLeaveColor(sender, e); }
         private void tbx_custname_family_KeyDown(object sender, KeyEventArgs e) { this.MoveNextOnEnter(sender, e); }
-        private void tbx_custname_family_KeyUp(object sender, KeyEventArgs e) { }
+        private void tbx_custname_family_KeyUp(object sender, KeyEventArgs e) { this.ClearKanaOfEmptyName(this.tbx_custname_family, this.tbx_custname_family_kana); }
         private void tbx_custname_family_KeyPress(object sender, KeyPressEventArgs e) { if (e.KeyChar == (char)Keys.Return) e.Handled = true; }
         private void tbx_custname_family_TextChanged(object sender, EventArgs e)
         {
@@ -2431,7 +2449,7 @@ namespace EvviZo
         private void tbx_custname_first_Enter(object sender, EventArgs e) { this.SetFocusColor(sender, e); }
         private void tbx_custname_first_Leave(object sender, EventArgs e) { this.SetLeaveColor(sender, e); }
         private void tbx_custname_first_KeyDown(object sender, KeyEventArgs e) { this.MoveNextOnEnter(sender, e); }
-        private void tbx_custname_first_KeyUp(object sender, KeyEventArgs e) { }
+        private void tbx_custname_first_KeyUp(object sender, KeyEventArgs e) { this.ClearKanaOfEmptyName(this.tbx_custname_first, this.tbx_custname_first_kana); }
         private void tbx_custname_first_KeyPress(object sender, KeyPressEventArgs e) { if (e.KeyChar == (char)Keys.Return) e.Handled = true; }
         private void tbx_custname_first_TextChanged(object sender, EventArgs e) { this.tbx_custname_family_TextChanged(sender, e); }
 
@@ -2452,7 +2470,7 @@ namespace EvviZo
         private void tbx_postcode_KeyDown(object sender, KeyEventArgs e) { this.MoveNextOnEnter(sender, e); }
         private void tbx_postcode_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e) { if (e.KeyCode == Keys.Tab) e.IsInputKey = false; }
 
-        // 郵便番号（7桁）が揃ったら、登録済み住所・郵便番号データから住所を入れる
+        // 郵便番号（7桁）が揃ったら、登録済み住所から住所を入れる（いくつもあれば一覧から選ぶ）
         private void tbx_postcode_KeyUp(object sender, KeyEventArgs e)
         {
             string postcode = this.tbx_postcode.Text.Replace("-", "");
@@ -2460,36 +2478,50 @@ namespace EvviZo
             {
                 return;
             }
-            string address = this.FindAddress(postcode);
-            if (address.Length > 0)
+            List<string> found = new List<string>();
+            List<string[]> registered = this.RegisteredAddresses();
+            for (int i = 0; i < registered.Count; i++)
             {
-                this.tbx_address1.Text = address;
+                if (Operators.CompareString(registered[i][0].Replace("-", ""), postcode, false) == 0)
+                {
+                    this.registered_address_index = i;
+                    found.Add(registered[i][1]);
+                }
+            }
+            if (found.Count == 1)
+            {
+                this.tbx_address1.Text = found[0];
+            }
+            else if (found.Count > 1)
+            {
+                this.lbx_searchresult.Items.Clear();
+                this.lbx_searchresult.Items.AddRange(found.ToArray());
+                this.lbl_searchresult.Text = Conversions.ToString(found.Count) + "件";
+                this.pnl_searchresult.Visible = true;
+                this.pnl_searchresult.BringToFront();
             }
         }
 
-        // 郵便番号の住所（登録済み住所が先）
-        private string FindAddress(string postcode)
+        // 登録済み住所（郵便番号と、その次の列の住所）
+        private List<string[]> RegisteredAddresses()
         {
+            List<string[]> addresses = new List<string[]>();
             DataSet zip = global::a.ab.Forms.MDIParentStart.rjw;
             if (zip == null || !zip.Tables.Contains(global::w.ac.ZIP_REGIST_ADDRESS))
             {
-                return "";
+                return addresses;
             }
             DataTable table = zip.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
             DataColumn column = table.Columns[(string)global::g.kk.azjs()];
-            if (column == null)
+            if (column == null || column.Ordinal + 1 >= table.Columns.Count)
             {
-                return "";
+                return addresses;
             }
-            for (int i = 0; i < table.Rows.Count; i++)
+            foreach (DataRow row in table.Rows)
             {
-                if (Operators.CompareString(Conversions.ToString(table.Rows[i][column]).Replace("-", ""), postcode, false) == 0 && column.Ordinal + 1 < table.Columns.Count)
-                {
-                    this.registered_address_index = i;
-                    return Conversions.ToString(table.Rows[i][column.Ordinal + 1]);
-                }
+                addresses.Add(new string[] { Conversions.ToString(row[column]), Conversions.ToString(row[column.Ordinal + 1]) });
             }
-            return "";
+            return addresses;
         }
 
         private void tbx_tel_KeyUp(object sender, KeyEventArgs e) { this.MoveNextOnEnter(sender, e); }
@@ -2634,44 +2666,100 @@ namespace EvviZo
         private void btn_cancel_samepostcode_Click(object sender, EventArgs e) { this.pnl_samepostcode.Visible = false; }
         private void btn_cancel_address_Click(object sender, EventArgs e) { this.pnl_addressregist.Visible = false; }
 
-        private void SetAddressFromList(ListBox list)
+        // 一覧で選んだ住所を住所欄へ（「都道府県名を含める」が外れていれば都道府県名を除いて）
+        private void SetAddressFromList(ListBox list, CheckBox contain_pref)
         {
-            if (list.SelectedItem != null)
+            if (list.SelectedItem == null)
             {
-                this.tbx_address1.Text = Conversions.ToString(list.SelectedItem);
+                return;
+            }
+            string address = Conversions.ToString(list.SelectedItem);
+            if (!contain_pref.Checked)
+            {
+                foreach (object pref in this.cbbx_prefname.Items)
+                {
+                    if (address.StartsWith(Conversions.ToString(pref)))
+                    {
+                        address = address.Substring(Conversions.ToString(pref).Length);
+                        break;
+                    }
+                }
+            }
+            this.tbx_address1.Text = address;
+        }
+
+        private void lbx_searchresult_SelectedIndexChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_searchresult, this.cbx_contain_pref_searchresult); }
+        private void lbx_searchresult_DoubleClick(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_searchresult, this.cbx_contain_pref_searchresult); this.pnl_searchresult.Visible = false; }
+        private void lbx_addresslist_SelectedIndexChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_addresslist, this.cbx_contain_pref_samelist); }
+        private void lbx_addresslist_DoubleClick(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_addresslist, this.cbx_contain_pref_samelist); this.pnl_samepostcode.Visible = false; }
+        private void lbx_area_SelectedIndexChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_area, this.cbx_contain_prefname); }
+        private void lbx_postcode_townname_SelectedIndexChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_postcode_townname, this.cbx_contain_prefname); }
+
+        // 都道府県名を含めるかどうかを変えたら、選んである住所を入れ直す
+        private void cbx_contain_pref_searchresult_CheckedChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_searchresult, this.cbx_contain_pref_searchresult); }
+        private void cbx_contain_pref_samelist_CheckedChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_addresslist, this.cbx_contain_pref_samelist); }
+        private void cbx_contain_prefname_CheckedChanged(object sender, EventArgs e)
+        {
+            this.SetAddressFromList(this.lbx_area.SelectedItem != null ? this.lbx_area : this.lbx_postcode_townname, this.cbx_contain_prefname);
+        }
+
+        // 都道府県を選んだら、その都道府県の登録済み住所の市区町村を並べる
+        private void cbbx_prefname_SelectedIndexChanged(object sender, EventArgs e) { this.ShowCityList(); }
+        private void cbbx_prefname_SelectionChangeCommitted(object sender, EventArgs e) { this.ShowCityList(); }
+
+        private void ShowCityList()
+        {
+            this.cbbx_cityname.Items.Clear();
+            this.cbbx_cityname.Text = "";
+            string pref = this.cbbx_prefname.Text;
+            if (pref.Length == 0)
+            {
+                return;
+            }
+            foreach (string[] registered in this.RegisteredAddresses())
+            {
+                if (!registered[1].StartsWith(pref))
+                {
+                    continue;
+                }
+                // 市区町村名は都道府県名の後ろ、市・区・町・村・郡まで
+                string rest = registered[1].Substring(pref.Length);
+                int end = rest.IndexOfAny(new char[] { '市', '区', '町', '村', '郡' });
+                if (end >= 0 && !this.cbbx_cityname.Items.Contains(rest.Substring(0, end + 1)))
+                {
+                    this.cbbx_cityname.Items.Add(rest.Substring(0, end + 1));
+                }
             }
         }
 
-        private void lbx_searchresult_SelectedIndexChanged(object sender, EventArgs e) { }
-        private void lbx_searchresult_DoubleClick(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_searchresult); this.pnl_searchresult.Visible = false; }
-        private void lbx_addresslist_SelectedIndexChanged(object sender, EventArgs e) { }
-        private void lbx_addresslist_DoubleClick(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_addresslist); this.pnl_samepostcode.Visible = false; }
-        private void lbx_area_SelectedIndexChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_area); }
-        private void lbx_postcode_townname_SelectedIndexChanged(object sender, EventArgs e) { this.SetAddressFromList(this.lbx_postcode_townname); }
-        private void cbx_contain_pref_searchresult_CheckedChanged(object sender, EventArgs e) { }
-        private void cbx_contain_pref_samelist_CheckedChanged(object sender, EventArgs e) { }
-        private void cbx_contain_prefname_CheckedChanged(object sender, EventArgs e) { }
-        private void cbbx_prefname_SelectedIndexChanged(object sender, EventArgs e) { this.cbbx_cityname.Text = ""; }
-        private void cbbx_prefname_SelectionChangeCommitted(object sender, EventArgs e) { this.cbbx_cityname.Text = ""; }
-        private void cbbx_cityname_SelectedIndexChanged(object sender, EventArgs e) { }
-        private void cbbx_cityname_SelectionChangeCommitted(object sender, EventArgs e) { }
+        // 市区町村を選んだら、その市区町村の登録済み住所を並べる
+        private void cbbx_cityname_SelectedIndexChanged(object sender, EventArgs e) { this.ShowTownList(); }
+        private void cbbx_cityname_SelectionChangeCommitted(object sender, EventArgs e) { this.ShowTownList(); }
+
+        private void ShowTownList()
+        {
+            this.lbx_postcode_townname.Items.Clear();
+            this.lbx_area.Items.Clear();
+            if (this.cbbx_prefname.Text.Length == 0 || this.cbbx_cityname.Text.Length == 0)
+            {
+                return;
+            }
+            foreach (string[] registered in this.RegisteredAddresses())
+            {
+                if (registered[1].StartsWith(this.cbbx_prefname.Text + this.cbbx_cityname.Text))
+                {
+                    this.lbx_postcode_townname.Items.Add(registered[1]);
+                }
+            }
+        }
 
         // 登録済み住所の一覧を開く
         private void btn_address_select_Click(object sender, EventArgs e)
         {
             this.lbx_addresslist.Items.Clear();
-            DataSet zip = global::a.ab.Forms.MDIParentStart.rjw;
-            if (zip != null && zip.Tables.Contains(global::w.ac.ZIP_REGIST_ADDRESS))
+            foreach (string[] registered in this.RegisteredAddresses())
             {
-                DataTable table = zip.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
-                DataColumn column = table.Columns[(string)global::g.kk.azjs()];
-                if (column != null && column.Ordinal + 1 < table.Columns.Count)
-                {
-                    foreach (DataRow row in table.Rows)
-                    {
-                        this.lbx_addresslist.Items.Add(Conversions.ToString(row[column.Ordinal + 1]));
-                    }
-                }
+                this.lbx_addresslist.Items.Add(registered[1]);
             }
             this.pnl_samepostcode.Visible = true;
             this.pnl_samepostcode.BringToFront();

@@ -1,0 +1,124 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Reflection;
+using System.Windows.Forms;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// The customer's registration dialog (name readings, address lists), the visitor entries, the sales and
+	// karte dialogs and Home's search boxes, shown and worked as the user does.
+	public class CustomerAndSalesDialogTests
+	{
+		// The customer dialog as the customer screen opens it to edit its customer.
+		private static Form CustomerEdit()
+		{
+			Type customer = typeof(MDIParentStart).Assembly.GetType("w.a");
+			ConstructorInfo edit = typeof(DialogCustRegisterEdit).GetConstructor(Reflect.Any, null, new[] { customer }, null);
+			return (Form)edit.Invoke(new[] { Activator.CreateInstance(customer, true) });
+		}
+
+		// The main window's postal data as the start leaves it (ImportZipCsv makes the set, then fills it).
+		private static void ZipDataLoaded()
+		{
+			Reflect.Set(Reflect.Main(), "rjw", new System.Data.DataSet());
+		}
+
+		// Where the action stopped (the message of what it threw, as the control raised it); null when it ran through.
+		private static string StopOf(Action action)
+		{
+			Exception stop = Record.Exception(action);
+			return (stop is TargetInvocationException ? stop.InnerException : stop)?.Message;
+		}
+
+		private static T Get<T>(object form, string name)
+		{
+			return (T)Reflect.Get(form, name);
+		}
+
+		// A name emptied with the keyboard empties its reading (the IME only ever adds to it).
+		[Fact]
+		public void ClearingTheNameClearsItsReading()
+		{
+			Form dialog = CustomerEdit();
+			TextBox family = Get<TextBox>(dialog, "tbx_custname_family");
+			TextBox kana = Get<TextBox>(dialog, "tbx_custname_family_kana");
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				kana.Text = "やまだ";
+				Reflect.Call(family, "OnKeyUp", new KeyEventArgs(Keys.Back));
+			}, out seen);
+
+			Assert.Empty(stops);
+			Assert.Equal("", kana.Text);
+		}
+
+		// An address chosen in the search result goes into the address box; 都道府県名を含める off leaves the
+		// prefecture out of it.
+		[Fact]
+		public void ChosenAddressGoesInWithOrWithoutThePrefecture()
+		{
+			Form dialog = CustomerEdit();
+			ListBox found = Get<ListBox>(dialog, "lbx_searchresult");
+			TextBox address = Get<TextBox>(dialog, "tbx_address1");
+			string with = null;
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				found.Items.AddRange(new object[] { "東京都港区芝公園4丁目", "東京都港区芝5丁目" });
+				found.SelectedIndex = 1;
+				with = address.Text;
+				Get<CheckBox>(dialog, "cbx_contain_pref_searchresult").Checked = false;
+			}, out seen);
+
+			Assert.Empty(stops);
+			Assert.Equal("東京都港区芝5丁目", with);
+			Assert.Equal("港区芝5丁目", address.Text);
+		}
+
+		// A full postcode looks its address up in the registered addresses, which w.ac names.
+		[Fact]
+		public void PostcodeLooksUpTheRegisteredAddresses()
+		{
+			ZipDataLoaded();
+			Form dialog = CustomerEdit();
+			TextBox postcode = Get<TextBox>(dialog, "tbx_postcode");
+			string stop = null;
+			List<Form> seen;
+			Reflect.ShowDialogWorked(dialog, () =>
+			{
+				postcode.Text = "105-0011";
+				stop = StopOf(() => Reflect.Call(postcode, "OnKeyUp", new KeyEventArgs(Keys.D1)));
+			}, out seen);
+
+			Assert.Equal(Reflect.WacStop, stop);
+		}
+
+		// Choosing a prefecture lists its cities and choosing a city its addresses, both from the registered
+		// addresses that w.ac names.
+		[Fact]
+		public void PrefectureAndCityListTheRegisteredAddresses()
+		{
+			ZipDataLoaded();
+			Form dialog = CustomerEdit();
+			ComboBox pref = Get<ComboBox>(dialog, "cbbx_prefname");
+			ComboBox city = Get<ComboBox>(dialog, "cbbx_cityname");
+			string[] stops = null;
+			List<Form> seen;
+			Reflect.ShowDialogWorked(dialog, () =>
+			{
+				stops = new[]
+				{
+					StopOf(() => pref.SelectedIndex = pref.Items.IndexOf("東京都")),
+					StopOf(() => { city.Text = "港区"; Reflect.Call(city, "OnSelectionChangeCommitted", EventArgs.Empty); }),
+				};
+			}, out seen);
+
+			Assert.Equal(47, pref.Items.Count);
+			Assert.Equal(new[] { Reflect.WacStop, Reflect.WacStop }, stops);
+		}
+	}
+}
