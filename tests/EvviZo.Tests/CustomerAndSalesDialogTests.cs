@@ -120,5 +120,51 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(47, pref.Items.Count);
 			Assert.Equal(new[] { Reflect.WacStop, Reflect.WacStop }, stops);
 		}
+
+		// The karte's system coordination: a reversed period is refused with its warning, which goes once the box
+		// is entered to mend it; a right period is taken.
+		[Fact]
+		public void SystemCoordinationChecksItsPeriod()
+		{
+			DialogSysCoordVFile dialog = new DialogSysCoordVFile("1001-01", "ポチ", "2027/02/10");
+			TextBox begin = Get<TextBox>(dialog, "tbx_range_begin");
+			Label warning = Get<Label>(dialog, "lbl_warn_range");
+			bool refused = false, mending = true;
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				Get<RadioButton>(dialog, "rbtn_range").Checked = true;
+				begin.Text = "2027/02/10";
+				Get<TextBox>(dialog, "tbx_range_end").Text = "2027/02/01";
+				Get<Button>(dialog, "btn_ok").PerformClick();
+				refused = warning.Visible && dialog.DialogResult == DialogResult.None;
+				Reflect.Call(begin, "OnEnter", EventArgs.Empty);
+				mending = warning.Visible;
+				begin.Text = "2027/01/10";
+				Get<Button>(dialog, "btn_ok").PerformClick();
+			}, out seen);
+
+			Assert.Empty(stops);
+			Assert.True(refused);
+			Assert.False(mending);
+			Assert.Equal(DialogResult.OK, dialog.DialogResult);
+		}
+
+		// The calendar beside a date of the period writes the picked day into it.
+		[Fact]
+		public void SystemCoordinationCalendarWritesTheDay()
+		{
+			DialogSysCoordVFile dialog = new DialogSysCoordVFile("1001-01", "ポチ", "2027/02/10");
+			Reflect.Call(dialog, "OnLoad", EventArgs.Empty);
+			Get<RadioButton>(dialog, "rbtn_range").Checked = true;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				closer.OnSeen = f => Reflect.Press(Reflect.Get(f, "btn_ok"));
+				Reflect.Press(Reflect.Get(dialog, "btn_calendar_end"));
+				Assert.IsType<FormCalendar>(Assert.Single(closer.Seen));
+			}
+			Assert.Equal(DateTime.Today, DateTime.Parse(Get<TextBox>(dialog, "tbx_range_end").Text));
+			dialog.Dispose();
+		}
 	}
 }
