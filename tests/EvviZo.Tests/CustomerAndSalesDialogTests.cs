@@ -166,5 +166,75 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(DateTime.Today, DateTime.Parse(Get<TextBox>(dialog, "tbx_range_end").Text));
 			dialog.Dispose();
 		}
+
+		// The entry of a karte for an unregistered owner opens with its warnings down and the registered pet kinds to
+		// choose from.
+		[Fact]
+		public void UnregisteredKarteEntryListsThePetKinds()
+		{
+			Type ag = typeof(MDIParentStart).Assembly.GetType("w.ag");
+			string column = (string)typeof(MDIParentStart).Assembly.GetType("g.kk").GetMethod("aajq", Reflect.Any).Invoke(null, null);
+			System.Data.DataTable kinds = new System.Data.DataTable();
+			kinds.Columns.Add(column);
+			kinds.Rows.Add("犬");
+			kinds.Rows.Add("猫");
+			FieldInfo kindTable = ag.GetField("dtPetKind", Reflect.Any);
+			object loaded = kindTable.GetValue(null);
+			kindTable.SetValue(null, kinds);
+			try
+			{
+				DialogUnRegistKarteAdd dialog = new DialogUnRegistKarteAdd();
+				bool warned = true;
+				List<Form> seen;
+				List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+					warned = Get<Label>(dialog, "lbl_warn_custnamesize").Visible || Get<Label>(dialog, "lbl_warn_petnamesize").Visible, out seen);
+
+				Assert.Empty(stops);
+				Assert.False(warned);
+				Assert.Equal(new object[] { "犬", "猫" }, Get<ComboBox>(dialog, "cbbx_kind").Items.Cast<object>());
+			}
+			finally
+			{
+				kindTable.SetValue(null, loaded);
+			}
+		}
+
+		// The sale's details show the karte number of its row.
+		[Fact]
+		public void SaleDetailsShowTheKarteNumber()
+		{
+			string column = (string)typeof(MDIParentStart).Assembly.GetType("g.kk").GetMethod("aayt", Reflect.Any).Invoke(null, null);
+			System.Data.DataTable sales = new System.Data.DataTable();
+			sales.Columns.Add(column);
+			sales.Rows.Add("1001-01");
+			DialogSalesDetail dialog = new DialogSalesDetail(sales.Rows[0]);
+			string shown = null;
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () => shown = Get<Label>(dialog, "lbl_karte_no").Text, out seen);
+
+			Assert.Empty(stops);
+			Assert.Equal("1001-01", shown);
+		}
+
+		// A sale paid at the self-register can't go back before its checkout: only after-checkout editing is offered.
+		[Fact]
+		public void SelfRegisterSaleIsEditedAfterItsCheckout()
+		{
+			DialogSalesEdit_Select dialog = new DialogSalesEdit_Select(true, "A-0001");
+			bool beforeOffered = true;
+			string title = null;
+			List<Form> seen;
+			Reflect.ShowDialogWorked(dialog, () =>
+			{
+				beforeOffered = Get<Button>(dialog, "btn_before_checkout").Enabled;
+				title = Get<Label>(dialog, "lbl_title").Text;
+				Get<Button>(dialog, "btn_after_checkout").PerformClick();
+			}, out seen);
+
+			Assert.False(beforeOffered);
+			Assert.Contains("A-0001", title);
+			Assert.Equal(DialogResult.OK, dialog.DialogResult);
+			Assert.False(dialog.is_before_checkout);
+		}
 	}
 }
