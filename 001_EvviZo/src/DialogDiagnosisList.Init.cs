@@ -36,114 +36,117 @@ namespace EvviZo
 			this.Panel1.SuspendLayout();
 			this.SuspendLayout();
 			//
+			// C1DockingTab1
+			//
+			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
+			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
+			this.C1DockingTab1.Location = new System.Drawing.Point(12, 12);
+			this.C1DockingTab1.Name = "C1DockingTab1";
+			this.C1DockingTab1.Size = new System.Drawing.Size(496, 410);
+			this.C1DockingTab1.TabIndex = 0;
+			//
+			// C1DockingTabPage1
+			//
+			this.C1DockingTabPage1.Controls.Add(this.pnl_diagnosislist);
+			this.C1DockingTabPage1.Name = "C1DockingTabPage1";
+			this.C1DockingTabPage1.Text = "一般";
+			//
+			// pnl_diagnosislist
+			//
+			this.pnl_diagnosislist.Controls.Add(this.lbl_category);
+			this.pnl_diagnosislist.Controls.Add(this.cbbx_general);
+			this.pnl_diagnosislist.Controls.Add(this.c1fg_general);
+			this.pnl_diagnosislist.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.pnl_diagnosislist.Name = "pnl_diagnosislist";
+			//
+			// lbl_category
+			//
+			this.lbl_category.Location = new System.Drawing.Point(8, 10);
+			this.lbl_category.Name = "lbl_category";
+			this.lbl_category.Size = new System.Drawing.Size(60, 20);
+			this.lbl_category.Text = "分類";
+			//
+			// cbbx_general
+			//
+			this.cbbx_general.Location = new System.Drawing.Point(72, 7);
+			this.cbbx_general.Name = "cbbx_general";
+			this.cbbx_general.Size = new System.Drawing.Size(240, 23);
+			this.cbbx_general.TabIndex = 0;
+			//
+			// c1fg_general
+			//
+			this.c1fg_general.Location = new System.Drawing.Point(8, 38);
+			this.c1fg_general.Name = "c1fg_general";
+			this.c1fg_general.Size = new System.Drawing.Size(470, 330);
+			this.c1fg_general.TabIndex = 1;
+			//
+			// C1DockingTabPage2
+			//
+			this.C1DockingTabPage2.Controls.Add(this.Panel1);
+			this.C1DockingTabPage2.Name = "C1DockingTabPage2";
+			this.C1DockingTabPage2.Text = "アニコム";
+			//
+			// Panel1
+			//
+			this.Panel1.Controls.Add(this.Label1);
+			this.Panel1.Controls.Add(this.cbbx_anicom);
+			this.Panel1.Controls.Add(this.c1fg_anicom);
+			this.Panel1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.Panel1.Name = "Panel1";
+			//
+			// Label1
+			//
+			this.Label1.Location = new System.Drawing.Point(8, 10);
+			this.Label1.Name = "Label1";
+			this.Label1.Size = new System.Drawing.Size(60, 20);
+			this.Label1.Text = "分類";
+			//
+			// cbbx_anicom
+			//
+			this.cbbx_anicom.Location = new System.Drawing.Point(72, 7);
+			this.cbbx_anicom.Name = "cbbx_anicom";
+			this.cbbx_anicom.Size = new System.Drawing.Size(240, 23);
+			this.cbbx_anicom.TabIndex = 0;
+			//
+			// c1fg_anicom
+			//
+			this.c1fg_anicom.Location = new System.Drawing.Point(8, 38);
+			this.c1fg_anicom.Name = "c1fg_anicom";
+			this.c1fg_anicom.Size = new System.Drawing.Size(470, 330);
+			this.c1fg_anicom.TabIndex = 1;
+			//
 			// btn_ok
 			//
-			this.btn_ok.Location = new System.Drawing.Point(12, 12);
+			this.btn_ok.Location = new System.Drawing.Point(326, 430);
 			this.btn_ok.Name = "btn_ok";
 			this.btn_ok.Size = new System.Drawing.Size(88, 28);
-			this.btn_ok.TabIndex = 0;
+			this.btn_ok.TabIndex = 1;
 			this.btn_ok.Text = "OK";
 			this.btn_ok.UseVisualStyleBackColor = true;
 			//
 			// btn_cancel
 			//
-			this.btn_cancel.Location = new System.Drawing.Point(106, 12);
+			this.btn_cancel.Location = new System.Drawing.Point(420, 430);
 			this.btn_cancel.Name = "btn_cancel";
 			this.btn_cancel.Size = new System.Drawing.Size(88, 28);
-			this.btn_cancel.TabIndex = 1;
+			this.btn_cancel.TabIndex = 2;
 			this.btn_cancel.Text = "キャンセル";
 			this.btn_cancel.UseVisualStyleBackColor = true;
-			//
-			// pnl_diagnosislist
-			//
-			this.pnl_diagnosislist.Location = new System.Drawing.Point(200, 12);
-			this.pnl_diagnosislist.Name = "pnl_diagnosislist";
-			this.pnl_diagnosislist.Size = new System.Drawing.Size(200, 120);
-			//
-			// c1fg_general
-			//
-			this.c1fg_general.Location = new System.Drawing.Point(12, 138);
-			this.c1fg_general.Name = "c1fg_general";
-			this.c1fg_general.Size = new System.Drawing.Size(400, 200);
-			this.c1fg_general.TabIndex = 3;
-			//
-			// cbbx_general
-			//
-			this.cbbx_general.Location = new System.Drawing.Point(418, 138);
-			this.cbbx_general.Name = "cbbx_general";
-			this.cbbx_general.Size = new System.Drawing.Size(160, 23);
-			this.cbbx_general.TabIndex = 4;
-			//
-			// lbl_category
-			//
-			this.lbl_category.Location = new System.Drawing.Point(584, 138);
-			this.lbl_category.Name = "lbl_category";
-			this.lbl_category.Size = new System.Drawing.Size(100, 20);
-			//
-			// C1DockingTab1
-			//
-			this.C1DockingTab1.Location = new System.Drawing.Point(12, 344);
-			this.C1DockingTab1.Name = "C1DockingTab1";
-			this.C1DockingTab1.Size = new System.Drawing.Size(780, 300);
-			this.C1DockingTab1.TabIndex = 6;
-			//
-			// C1DockingTabPage1
-			//
-			this.C1DockingTabPage1.Name = "C1DockingTabPage1";
-			//
-			// C1DockingTabPage2
-			//
-			this.C1DockingTabPage2.Name = "C1DockingTabPage2";
-			//
-			// Panel1
-			//
-			this.Panel1.Location = new System.Drawing.Point(12, 650);
-			this.Panel1.Name = "Panel1";
-			this.Panel1.Size = new System.Drawing.Size(200, 120);
-			//
-			// c1fg_anicom
-			//
-			this.c1fg_anicom.Location = new System.Drawing.Point(218, 650);
-			this.c1fg_anicom.Name = "c1fg_anicom";
-			this.c1fg_anicom.Size = new System.Drawing.Size(400, 200);
-			this.c1fg_anicom.TabIndex = 10;
-			//
-			// cbbx_anicom
-			//
-			this.cbbx_anicom.Location = new System.Drawing.Point(624, 650);
-			this.cbbx_anicom.Name = "cbbx_anicom";
-			this.cbbx_anicom.Size = new System.Drawing.Size(160, 23);
-			this.cbbx_anicom.TabIndex = 11;
-			//
-			// Label1
-			//
-			this.Label1.Location = new System.Drawing.Point(12, 856);
-			this.Label1.Name = "Label1";
-			this.Label1.Size = new System.Drawing.Size(100, 20);
-			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage1);
-			this.C1DockingTab1.Controls.Add(this.C1DockingTabPage2);
 			//
 			// DialogDiagnosisList
 			//
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			this.ClientSize = new System.Drawing.Size(820, 891);
-			this.Controls.Add(this.Label1);
-			this.Controls.Add(this.cbbx_anicom);
-			this.Controls.Add(this.c1fg_anicom);
-			this.Controls.Add(this.Panel1);
+			this.ClientSize = new System.Drawing.Size(520, 470);
 			this.Controls.Add(this.C1DockingTab1);
-			this.Controls.Add(this.lbl_category);
-			this.Controls.Add(this.cbbx_general);
-			this.Controls.Add(this.c1fg_general);
-			this.Controls.Add(this.pnl_diagnosislist);
-			this.Controls.Add(this.btn_cancel);
 			this.Controls.Add(this.btn_ok);
+			this.Controls.Add(this.btn_cancel);
 			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
 			this.MaximizeBox = false;
 			this.MinimizeBox = false;
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
 			this.Name = "DialogDiagnosisList";
+			this.Text = "診断名の選択";
 			this.pnl_diagnosislist.ResumeLayout(false);
 			this.C1DockingTab1.ResumeLayout(false);
 			this.C1DockingTabPage1.ResumeLayout(false);
@@ -164,8 +167,11 @@ namespace EvviZo
 			ShowDiagnoses(c1fg_general, dt_generalCategory, dt_generalDiagnosis, cbbx_general.SelectedIndex);
 		}
 
+		// 一覧を替えたら、前の一覧で選びかけた診断名は取り消す
 		private void C1DockingTab1_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ResultText1 = "";
+			ResultText2 = "";
 		}
 
 		// アニコムの診断名: ダブルクリックで選ぶ

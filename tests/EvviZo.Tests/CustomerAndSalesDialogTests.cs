@@ -236,5 +236,36 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
 			Assert.False(dialog.is_before_checkout);
 		}
+
+		// Two diagnoses are chosen from one list: a first one chosen in the other list is forgotten when the list
+		// is changed.
+		[Fact]
+		public void DiagnosisListForgetsAChoiceOfTheOtherList()
+		{
+			TextBox first = new TextBox(), second = new TextBox();
+			DialogDiagnosisList dialog = new DialogDiagnosisList(false, ref first, ref second);
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				C1.Win.C1FlexGrid.C1FlexGrid general = Get<C1.Win.C1FlexGrid.C1FlexGrid>(dialog, "c1fg_general");
+				C1.Win.C1FlexGrid.C1FlexGrid anicom = Get<C1.Win.C1FlexGrid.C1FlexGrid>(dialog, "c1fg_anicom");
+				general.Rows.Count = general.Rows.Fixed;
+				general.AddItem(new object[] { "外耳炎" }, general.Rows.Count, general.Cols.Fixed);
+				general.Row = general.Rows.Fixed;
+				Reflect.Call(general, "OnDoubleClick", EventArgs.Empty);
+				Get<C1.Win.C1Command.C1DockingTab>(dialog, "C1DockingTab1").SelectedIndex = 1;
+				anicom.Rows.Count = anicom.Rows.Fixed;
+				anicom.AddItem(new object[] { "皮膚炎" }, anicom.Rows.Count, anicom.Cols.Fixed);
+				anicom.AddItem(new object[] { "結膜炎" }, anicom.Rows.Count, anicom.Cols.Fixed);
+				anicom.Row = anicom.Rows.Fixed;
+				Reflect.Call(anicom, "OnDoubleClick", EventArgs.Empty);
+				anicom.Row = anicom.Rows.Fixed + 1;
+				Reflect.Call(anicom, "OnDoubleClick", EventArgs.Empty);
+			}, out seen);
+
+			Assert.Empty(stops);
+			Assert.Equal("皮膚炎", first.Text);
+			Assert.Equal("結膜炎", second.Text);
+		}
 	}
 }
