@@ -238,12 +238,16 @@ namespace EvviZo
             }
         }
 
+        // The list's tip comes up only over a data cell, not over the header rows or the item-name column (as
+        // MouseEnterCell sets it); the footer's only over its totals row.
         private void c_tip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
         {
+            e.Cancel = c1fg_aggr_list.MouseRow < c1fg_aggr_list.Rows.Fixed || c1fg_aggr_list.MouseCol == c1fg_aggr_list.Cols.IndexOf((string)global::g.kk.ariw());
         }
 
         private void c_footer_tip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
         {
+            e.Cancel = c1fg_aggr_footer.MouseRow != 0;
         }
 
         // The rows of a grid, its header row and its totals row as the arrays ExportExcel takes.

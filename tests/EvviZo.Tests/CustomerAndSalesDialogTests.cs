@@ -267,5 +267,27 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("皮膚炎", first.Text);
 			Assert.Equal("結膜炎", second.Text);
 		}
+
+		// 料金項目別集計's amount tips come up over the totals row's cells, and not once the mouse has left them.
+		[Fact]
+		public void SalesByMonthTipComesUpOverTheTotals()
+		{
+			FormBizByMonth screen = Reflect.ShowScreen(Reflect.Mode("MODE_BIZ_SALES_BY_ITEM_BY_MONTH")).childFormBizByItemByMonth;
+			Reflect.Call(screen, "OnLoad", EventArgs.Empty);
+			C1.Win.C1FlexGrid.C1FlexGrid footer = Get<C1.Win.C1FlexGrid.C1FlexGrid>(screen, "c1fg_aggr_footer");
+			footer.Rows.Count = 1;
+			footer.Cols.Count = 3;
+			footer[0, 1] = "5000";
+			System.Drawing.Rectangle cell = footer.GetCellRect(0, 1);
+			Reflect.Call(footer, "OnMouseMove", new MouseEventArgs(MouseButtons.None, 0, cell.X + 2, cell.Y + 2, 0));
+			C1.Win.C1SuperTooltip.PopupEventArgs over = new C1.Win.C1SuperTooltip.PopupEventArgs(footer);
+			Reflect.Call(screen, "c_footer_tip_Popup", Reflect.Get(screen, "c_footer_tip"), over);
+			Reflect.Call(footer, "OnMouseLeave", EventArgs.Empty);
+			C1.Win.C1SuperTooltip.PopupEventArgs away = new C1.Win.C1SuperTooltip.PopupEventArgs(footer);
+			Reflect.Call(screen, "c_footer_tip_Popup", Reflect.Get(screen, "c_footer_tip"), away);
+
+			Assert.False(over.Cancel);
+			Assert.True(away.Cancel);
+		}
 	}
 }
