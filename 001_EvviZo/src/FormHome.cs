@@ -1,6 +1,7 @@
 namespace EvviZo
 {
     using C1.Win.C1Sizer;
+    using Microsoft.VisualBasic;
     using Microsoft.VisualBasic.CompilerServices;
     using System;
     using System.ComponentModel;
@@ -968,6 +969,11 @@ namespace EvviZo
             this.EraseBaloon();
             My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
             this.RaiseFormHiding(RuntimeHelpers.GetObjectValue(sender), e);
+            // キーワードがあれば、検索画面でそのまま検索する
+            if(this.tbx_search_keyword.Text.Trim().Length > 0)
+            {
+                My.MyProject.Forms.MDIParentStart.childFormSearch.SearchKeyword(this.tbx_search_keyword.Text.Trim());
+            }
         }
 
         // カルテNoで顧客情報を開く
@@ -993,11 +999,13 @@ namespace EvviZo
 
         private void tbx_search_keyword_Enter(object sender, EventArgs e)
         {
+            ModCommon.ChangeControlBackColor_Enter(sender, e);
             this.tbx_search_keyword.SelectAll();
         }
 
         private void tbx_search_keyword_Leave(object sender, EventArgs e)
         {
+            ModCommon.ChangeControlBackColor_Leave(sender, e);
         }
 
         private void tbx_search_keyword_TextChanged(object sender, EventArgs e)
@@ -1015,15 +1023,25 @@ namespace EvviZo
 
         private void tbx_search_no_Enter(object sender, EventArgs e)
         {
+            ModCommon.ChangeControlBackColor_Enter(sender, e);
             this.tbx_search_no.SelectAll();
         }
 
         private void tbx_search_no_Leave(object sender, EventArgs e)
         {
+            ModCommon.ChangeControlBackColor_Leave(sender, e);
         }
 
+        // 全角で打たれたカルテNoは半角にする
         private void tbx_search_no_TextChanged(object sender, EventArgs e)
         {
+            string narrow = Strings.StrConv(this.tbx_search_no.Text, VbStrConv.Narrow, 0);
+            if(Operators.CompareString(narrow, this.tbx_search_no.Text, false) != 0)
+            {
+                int caret = this.tbx_search_no.SelectionStart;
+                this.tbx_search_no.Text = narrow;
+                this.tbx_search_no.SelectionStart = caret;
+            }
         }
 
         // 初期設定(マスタ・設定プログラム)を起動する

@@ -289,5 +289,40 @@ namespace EvviZo.Tests.Jobs
 			Assert.False(over.Cancel);
 			Assert.True(away.Cancel);
 		}
+
+		// Home's keyword goes to the search screen, which searches it at once (its search reads w.ac's customers).
+		[Fact]
+		public void HomeKeywordIsSearchedOnTheSearchScreen()
+		{
+			MDIParentStart main = Reflect.ShowScreen(MDIParentStart.MODE_HOME);
+			TextBox keyword = Get<TextBox>(main.childFormHome, "tbx_search_keyword");
+			keyword.Text = "山田";
+			string stop = StopOf(() => Reflect.Call(keyword, "OnKeyPress", new KeyPressEventArgs((char)Keys.Return)));
+			keyword.Text = "";
+
+			Assert.Equal(MDIParentStart.MODE_SEARCH, main.mode_prev);
+			Assert.Equal("山田", Get<TextBox>(main.childFormSearch, "TextBoxSearchWord_Simple").Text);
+			Assert.Equal(Reflect.WacStop, stop);
+		}
+
+		// Home's karte number typed in full-width opens the customer of the half-width number; the box shows its
+		// focus while it has it.
+		[Fact]
+		public void HomeKarteNumberIsTakenInHalfWidth()
+		{
+			MDIParentStart main = Reflect.ShowScreen(MDIParentStart.MODE_HOME);
+			TextBox number = Get<TextBox>(main.childFormHome, "tbx_search_no");
+			Reflect.Call(number, "OnEnter", EventArgs.Empty);
+			System.Drawing.Color focused = number.BackColor;
+			number.Text = "１００１－０１";
+			Reflect.Call(number, "OnLeave", EventArgs.Empty);
+			System.Drawing.Color left = number.BackColor;
+			Reflect.Call(number, "OnKeyPress", new KeyPressEventArgs((char)Keys.Return));
+			number.Text = "";
+
+			Assert.Equal(MDIParentStart.MODE_CUSTINFO, main.mode_prev);
+			Assert.Equal("1001-01", main.m_karte_no);
+			Assert.NotEqual(focused, left);
+		}
 	}
 }
