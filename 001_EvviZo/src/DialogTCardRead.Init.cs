@@ -23,16 +23,17 @@ namespace EvviZo
 			//
 			// PictureBox1
 			//
-			this.PictureBox1.Location = new Point(12, 12);
+			this.PictureBox1.Location = new Point(8, 8);
 			this.PictureBox1.Name = "PictureBox1";
-			this.PictureBox1.Size = new Size(48, 48);
+			this.PictureBox1.Size = new Size(32, 32);
 			this.Controls.Add(this.PictureBox1);
 			//
 			// lbl_msg
 			//
-			this.lbl_msg.Location = new Point(12, 68);
+			this.lbl_msg.Location = new Point(46, 4);
 			this.lbl_msg.Name = "lbl_msg";
-			this.lbl_msg.Size = new Size(240, 20);
+			this.lbl_msg.Size = new Size(180, 20);
+			this.lbl_msg.Text = "カードを通してください";
 			this.Controls.Add(this.lbl_msg);
 			//
 			// Label2
@@ -47,6 +48,7 @@ namespace EvviZo
 			this.tbx_mag_DEBUG.Location = new Point(12, 124);
 			this.tbx_mag_DEBUG.Name = "tbx_mag_DEBUG";
 			this.tbx_mag_DEBUG.Size = new Size(200, 20);
+			this.tbx_mag_DEBUG.Visible = false;
 			this.Controls.Add(this.tbx_mag_DEBUG);
 			//
 			// lbl_worn
@@ -58,9 +60,9 @@ namespace EvviZo
 			//
 			// btn_close
 			//
-			this.btn_close.Location = new Point(12, 180);
+			this.btn_close.Location = new Point(150, 26);
 			this.btn_close.Name = "btn_close";
-			this.btn_close.Size = new Size(120, 24);
+			this.btn_close.Size = new Size(72, 24);
 			this.btn_close.Text = "中止";
 			this.btn_close.UseVisualStyleBackColor = true;
 			this.Controls.Add(this.btn_close);
@@ -70,6 +72,7 @@ namespace EvviZo
 			this.tbx_mag_card.Location = new Point(12, 212);
 			this.tbx_mag_card.Name = "tbx_mag_card";
 			this.tbx_mag_card.Size = new Size(200, 20);
+			this.tbx_mag_card.TabIndex = 0;
 			this.Controls.Add(this.tbx_mag_card);
 			//
 			// Label1
@@ -106,6 +109,7 @@ namespace EvviZo
 			this.AutoScaleMode = AutoScaleMode.Font;
 			this.ClientSize = new Size(264, 328);
 			this.Name = "DialogTCardRead";
+			this.Text = "Tカードの読み取り";
 			this.StartPosition = FormStartPosition.CenterParent;
 			this.ResumeLayout(false);
 		}

@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using System.Reflection;
+using System.Drawing;
 using System.Windows.Forms;
 using EvviZo;
 using Xunit;
@@ -323,6 +324,24 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(MDIParentStart.MODE_CUSTINFO, main.mode_prev);
 			Assert.Equal("1001-01", main.m_karte_no);
 			Assert.NotEqual(focused, left);
+		}
+
+		// The entry of a new customer and pets fits a 1280-wide screen: its OK is on the screen, captioned.
+		[Fact]
+		public void CustomerAndPetEntryShowsItsOk()
+		{
+			DialogVisitorAddCustPet entry = new DialogVisitorAddCustPet(true);
+			bool onScreen = false;
+			List<Form> seen;
+			Reflect.ShowDialogWorked(entry, () =>
+			{
+				Button ok = Get<Button>(entry, "btn_ok");
+				Rectangle screen = Screen.FromControl(entry).WorkingArea;
+				onScreen = ok.Visible && entry.Width <= 1280 && screen.Contains(ok.RectangleToScreen(ok.ClientRectangle));
+			}, out seen);
+
+			Assert.True(onScreen);
+			Assert.Equal("飼主番号", Get<Label>(entry, "Label9").Text);
 		}
 	}
 }
