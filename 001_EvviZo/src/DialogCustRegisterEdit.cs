@@ -2828,7 +2828,8 @@ namespace EvviZo
         private void pbx_tcard_icon_Click(object sender, EventArgs e) { this.lbl_tcard_input_Click(sender, e); }
         private void pbx_tcard_icon_Paint(object sender, PaintEventArgs e) { }
         private void cbx_tcard_not_regist_CheckedChanged(object sender, EventArgs e) { this.pnl_tcard_p2.Enabled = !this.cbx_tcard_not_regist.Checked; }
-        private void tbx_tcard_mag_read_TextChanged(object sender, EventArgs e) { }
+        // 読み取り中の磁気データから、カード番号をそのつど出す
+        private void tbx_tcard_mag_read_TextChanged(object sender, EventArgs e) { this.ReadTcardMagData(false); }
         private void tbx_tcard_member_id_Leave(object sender, EventArgs e) { this.SetLeaveColor(sender, e); }
         private void tbx_tcard_member_id_TextChanged(object sender, EventArgs e) { this.lbl_tcard_member_id_disp.Text = this.tbx_tcard_member_id.Text; }
         private void tbx_tcard_no_Leave(object sender, EventArgs e) { this.SetLeaveColor(sender, e); }

@@ -343,5 +343,17 @@ namespace EvviZo.Tests.Jobs
 			Assert.True(onScreen);
 			Assert.Equal("飼主番号", Get<Label>(entry, "Label9").Text);
 		}
+
+		// The T-card's magnetic data, as the reader types it, gives the card number.
+		[Fact]
+		public void TCardDataGivesTheCardNumber()
+		{
+			Form dialog = CustomerEdit();
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () => Get<TextBox>(dialog, "tbx_tcard_mag_read").Text = "A6001234567B", out seen);
+
+			Assert.Empty(stops);
+			Assert.Equal("6001234567", Get<TextBox>(dialog, "tbx_tcard_no").Text);
+		}
 	}
 }
