@@ -102,66 +102,71 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.xac");
 		}
 
-		// .8.Designer.cs:108 (PrintReport: one DM type)
+		// SetupByDmType (.8.Designer.cs:102) has no caller in any piece, and no piece shows what its part for each DM type
+		// sets up; they stay placeholders, on no user's path.
+		// .8.Designer.cs:108 (SetupByDmType: one DM type)
 		private void xam()
 		{
 			throw new NotSupportedException("FormDM.xam");
 		}
 
-		// .8.Designer.cs:113 (PrintReport: one DM type)
+		// .8.Designer.cs:113 (SetupByDmType: one DM type)
 		private void xah()
 		{
 			throw new NotSupportedException("FormDM.xah");
 		}
 
-		// .8.Designer.cs:118 (PrintReport: one DM type)
+		// .8.Designer.cs:118 (SetupByDmType: one DM type)
 		private void xai()
 		{
 			throw new NotSupportedException("FormDM.xai");
 		}
 
-		// .8.Designer.cs:123 (PrintReport: one DM type)
+		// .8.Designer.cs:123 (SetupByDmType: one DM type)
 		private void xaj()
 		{
 			throw new NotSupportedException("FormDM.xaj");
 		}
 
-		// .8.Designer.cs:128 (PrintReport: one DM type)
+		// .8.Designer.cs:128 (SetupByDmType: one DM type)
 		private void xak()
 		{
 			throw new NotSupportedException("FormDM.xak");
 		}
 
-		// .8.Designer.cs:138 (PrintReport: one DM type)
+		// .8.Designer.cs:138 (SetupByDmType: one DM type)
 		private void xal()
 		{
 			throw new NotSupportedException("FormDM.xal");
 		}
 
-		// .8.Designer.cs:143 (PrintReport: one DM type)
+		// .8.Designer.cs:143 (SetupByDmType: one DM type)
 		private void xap()
 		{
 			throw new NotSupportedException("FormDM.xap");
 		}
 
-		// .8.Designer.cs:154 (PrintReport: one DM type)
+		// .8.Designer.cs:154 (SetupByDmType: one DM type)
 		private void xas()
 		{
 			throw new NotSupportedException("FormDM.xas");
 		}
 
-		// .8.Designer.cs:159 (PrintReport: one DM type)
+		// .8.Designer.cs:159 (SetupByDmType: one DM type)
 		private void xaq()
 		{
 			throw new NotSupportedException("FormDM.xaq");
 		}
 
-		// .8.Designer.cs:164 (PrintReport: one DM type)
+		// .8.Designer.cs:164 (SetupByDmType: one DM type)
 		private void xar()
 		{
 			throw new NotSupportedException("FormDM.xar");
 		}
 
+		// The writers of each DM type's text and detail (WriteDmText, WriteDmDetail): no piece shows what they write or where
+		// (the targets' columns and the report's fields they would fill are unnamed, and no piece loads the DM's report
+		// layout), so they stay placeholders and the print stops at the writer of its type.
 		// .8.Designer.cs:732,787 (Normal, FileImport; the piece names it g, which the namespace g hides), WriteDmText
 		private void WriteDmText_Normal(string text, DataTable table)
 		{
@@ -296,7 +301,8 @@ namespace EvviZo
 
 		// DialogPrintSettingDm.vb.cs:88 (the dialog's print button): the DM's report under its title, one page a target: the
 		// DM's text (the comment when 文面 is checked) and its detail written for the targets of its type (WriteDmText,
-		// WriteDmDetail, .8.Designer.cs), then printed with the printer and paper the dialog chose (PrintReport).
+		// WriteDmDetail, .8.Designer.cs; their writers are placeholders, where the print stops), then printed with the
+		// printer and paper the dialog chose (PrintReport).
 		internal void DialogPrintSettingDm_End(DialogPrintSettingDm setting)
 		{
 			Cursor = Cursors.WaitCursor;

@@ -115,12 +115,14 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(1, Field<C1FlexGrid>(dm, "_c1fg_searchlist").Rows.Count);
 		}
 
-		// Print: the DM print setting opens and stops at its saved printer, read under a key from w.ac; its 印刷 then builds
-		// the DM's report, writing the DM's text for the targets of its type first.
+		// Print: the DM print setting of the DM chosen (未収金) opens and stops at its saved printer, read under a key from
+		// w.ac; its 印刷 builds the DM's report and writes the DM's text for the targets first, with the writer of the DM's
+		// type, which no piece holds (a placeholder).
 		[Fact]
 		public void PrintSettingsPrintReachesThePrint()
 		{
 			FormDM dm = Open();
+			Reflect.Press(Field<Button>(dm, "_btn_dm_unpaid"));
 			Exception print = null;
 			using (ModalCloser closer = new ModalCloser())
 			{
@@ -139,6 +141,8 @@ namespace EvviZo.Tests.Jobs
 				Assert.IsType<DialogPrintSettingDm>(Assert.Single(closer.Seen));
 				Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			}
+			Assert.IsType<NotSupportedException>(print);
+			Assert.Equal("FormDM.F", print.Message);
 			Assert.Contains("FormDM.WriteDmText", print.StackTrace);
 		}
 	}
