@@ -180,6 +180,7 @@ namespace EvviZo
 			//
 			this.C1DockingTab1.Location = new System.Drawing.Point(12, 264);
 			this.C1DockingTab1.Name = "C1DockingTab1";
+			this.C1DockingTab1.Enter += new System.EventHandler(this.Tab_Enter);
 			this.C1DockingTab1.Size = new System.Drawing.Size(780, 300);
 			this.C1DockingTab1.TabIndex = 8;
 			//
@@ -191,6 +192,7 @@ namespace EvviZo
 			//
 			this.c1fg_cc_category.Location = new System.Drawing.Point(12, 570);
 			this.c1fg_cc_category.Name = "c1fg_cc_category";
+			this.c1fg_cc_category.SelChange += new System.EventHandler(this.MemoCategory_SelChange);
 			this.c1fg_cc_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_cc_category.TabIndex = 10;
 			//
@@ -198,6 +200,9 @@ namespace EvviZo
 			//
 			this.c1fg_cc.Location = new System.Drawing.Point(12, 776);
 			this.c1fg_cc.Name = "c1fg_cc";
+			this.c1fg_cc.DoubleClick += new System.EventHandler(this.MemoItem_DoubleClick);
+			this.c1fg_cc.Enter += new System.EventHandler(this.Grid_Enter);
+			this.c1fg_cc.Leave += new System.EventHandler(this.Grid_Leave);
 			this.c1fg_cc.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_cc.TabIndex = 11;
 			//
@@ -209,6 +214,7 @@ namespace EvviZo
 			//
 			this.c1fg_sx_category.Location = new System.Drawing.Point(12, 982);
 			this.c1fg_sx_category.Name = "c1fg_sx_category";
+			this.c1fg_sx_category.SelChange += new System.EventHandler(this.MemoCategory_SelChange);
 			this.c1fg_sx_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_sx_category.TabIndex = 13;
 			//
@@ -216,6 +222,9 @@ namespace EvviZo
 			//
 			this.c1fg_sx.Location = new System.Drawing.Point(12, 1188);
 			this.c1fg_sx.Name = "c1fg_sx";
+			this.c1fg_sx.DoubleClick += new System.EventHandler(this.MemoItem_DoubleClick);
+			this.c1fg_sx.Enter += new System.EventHandler(this.Grid_Enter);
+			this.c1fg_sx.Leave += new System.EventHandler(this.Grid_Leave);
 			this.c1fg_sx.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_sx.TabIndex = 14;
 			//
@@ -227,6 +236,7 @@ namespace EvviZo
 			//
 			this.c1fg_diag_category.Location = new System.Drawing.Point(12, 1394);
 			this.c1fg_diag_category.Name = "c1fg_diag_category";
+			this.c1fg_diag_category.SelChange += new System.EventHandler(this.MemoCategory_SelChange);
 			this.c1fg_diag_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_diag_category.TabIndex = 16;
 			//
@@ -234,6 +244,9 @@ namespace EvviZo
 			//
 			this.c1fg_diag.Location = new System.Drawing.Point(12, 1600);
 			this.c1fg_diag.Name = "c1fg_diag";
+			this.c1fg_diag.DoubleClick += new System.EventHandler(this.MemoItem_DoubleClick);
+			this.c1fg_diag.Enter += new System.EventHandler(this.Grid_Enter);
+			this.c1fg_diag.Leave += new System.EventHandler(this.Grid_Leave);
 			this.c1fg_diag.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_diag.TabIndex = 17;
 			//
@@ -245,6 +258,9 @@ namespace EvviZo
 			//
 			this.c1fg_treat.Location = new System.Drawing.Point(12, 1806);
 			this.c1fg_treat.Name = "c1fg_treat";
+			this.c1fg_treat.DoubleClick += new System.EventHandler(this.MemoItem_DoubleClick);
+			this.c1fg_treat.Enter += new System.EventHandler(this.Grid_Enter);
+			this.c1fg_treat.Leave += new System.EventHandler(this.Grid_Leave);
 			this.c1fg_treat.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_treat.TabIndex = 19;
 			//
@@ -252,6 +268,7 @@ namespace EvviZo
 			//
 			this.c1fg_treat_category.Location = new System.Drawing.Point(12, 2012);
 			this.c1fg_treat_category.Name = "c1fg_treat_category";
+			this.c1fg_treat_category.SelChange += new System.EventHandler(this.MemoCategory_SelChange);
 			this.c1fg_treat_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_treat_category.TabIndex = 20;
 			//
@@ -842,10 +859,64 @@ namespace EvviZo
 			Grid_Enter(sender, e);
 		}
 
-		// Editing a memo kept before: no piece writes a memo's change (the OK's insert,
-		// GetInsCmdConsultHistory, is missing too), so nothing is saved here.
+		// The memo kept before takes the text written: its comment row (the row's first column, as
+		// the karte's comment button takes it) gets the text and the time of the change, in the
+		// columns the karte reads a comment by (FormConsultHistory.6.cs).
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
+			if (MessageBox.Show(modMain.MESSAGE_EKARTE_18, modMain.MESSAGE_CAPTION_3, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != System.Windows.Forms.DialogResult.Yes)
+			{
+				return;
+			}
+			try
+			{
+				using (SqlConnection conn = new SqlConnection(modMain.DBConnectionStr))
+				{
+					conn.Open();
+					SqlCommand cmd = conn.CreateCommand();
+					cmd.CommandText = (string)global::g.kk.yyj() + modMain.TBL_COMMENT + (string)global::g.kk.absj()
+						+ (string)global::g.kk.afvl() + " = @memo, " + (string)global::g.kk.anom() + " = @co_update" + (string)global::g.kk.anfu() + "@consult_id";
+					cmd.Parameters.AddWithValue("@memo", tbx_memo.Text);
+					cmd.Parameters.AddWithValue("@co_update", DateAndTime.Now.ToString(modMain.SQL_DB_DATETIMEFORMAT));
+					cmd.Parameters.AddWithValue("@consult_id", _data_row[0]);
+					cmd.ExecuteNonQuery();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(modMain.MESSAGE_EKARTE_20 + ex.Message, modMain.MESSAGE_CAPTION_4, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+				return;
+			}
+			DialogResult = DialogResult.OK;
+		}
+
+		// The chosen category's items in the list of its tab.
+		private void MemoCategory_SelChange(object sender, EventArgs e)
+		{
+			C1.Win.C1FlexGrid.C1FlexGrid grid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
+			if (grid.Row < grid.Rows.Fixed || !Information.IsNumeric(grid[grid.Row, 0]))
+			{
+				return;
+			}
+			int category_id = Conversions.ToInteger(grid[grid.Row, 0]);
+			if (grid == c1fg_cc_category)
+				SetItemGrid(c1fg_cc, _grp_id_cc, category_id);
+			else if (grid == c1fg_sx_category)
+				SetItemGrid(c1fg_sx, _grp_id_sx, category_id);
+			else if (grid == c1fg_diag_category)
+				SetItemGrid(c1fg_diag, _grp_id_diag, category_id);
+			else
+				SetItemGrid(c1fg_treat, _grp_id_treat, category_id);
+		}
+
+		// A double click puts the item's text (SetItemGrid's third column) into the memo.
+		private void MemoItem_DoubleClick(object sender, EventArgs e)
+		{
+			C1.Win.C1FlexGrid.C1FlexGrid grid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
+			if (grid.Row >= grid.Rows.Fixed)
+			{
+				InsertText(Conversions.ToString(grid[grid.Row, 2]));
+			}
 		}
 
 		// The route of one's own is written in its box, open while its button is chosen.
@@ -875,10 +946,57 @@ namespace EvviZo
 			AddPsSet(1);
 		}
 
-		// The previous memo: no piece names the memo's text column or reads a memo back, so its
-		// text can't be had.
+		// The pet's previous memo (the latest comment of another consult, read as the karte reads the
+		// pet's comments) goes into the memo; a memo already written asks first whether it is
+		// replaced or the previous one added at the caret.
 		private void btn_last_do_Click(object sender, EventArgs e)
 		{
+			DataTable table = new DataTable();
+			try
+			{
+				using (SqlConnection conn = new SqlConnection(modMain.DBConnectionStr))
+				{
+					conn.Open();
+					SqlCommand cmd = conn.CreateCommand();
+					cmd.CommandText = (string)global::g.kk.ypv() + modMain.TBL_COMMENT + (string)global::g.kk.anoh() + modMain.TBL_CONSULT_HISTORY + (string)global::g.kk.anoi() + "@pet_id" + (string)global::g.kk.yqa();
+					cmd.Parameters.AddWithValue("@pet_id", _pet_id);
+					table.Load(cmd.ExecuteReader());
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show("前回のメモを読み込めませんでした。\r\n" + ex.Message, modMain.MESSAGE_CAPTION_4, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+				return;
+			}
+			DataRow last = null;
+			foreach (DataRow row in table.Select(null, (string)global::g.kk.ahbi()))
+			{
+				if (Conversions.ToInteger(row[(string)global::g.kk.ahax()]) != _history_id)
+				{
+					last = row;
+				}
+			}
+			if (last == null)
+			{
+				MessageBox.Show("前回のメモはありません。", modMain.MESSAGE_CAPTION_1, MessageBoxButtons.OK, MessageBoxIcon.Information);
+				return;
+			}
+			if (Operators.CompareString(tbx_memo.Text, "", false) != 0)
+			{
+				using (DialogEkarteLastDo dialog = new DialogEkarteLastDo(DialogEkarteLastDo.DispMode.Memo))
+				{
+					if (dialog.ShowDialog(this) != DialogResult.OK)
+					{
+						return;
+					}
+					if (dialog.IsOverwrite)
+					{
+						tbx_memo.Focus();
+						tbx_memo.SelectAll();
+					}
+				}
+			}
+			InsertText(Conversions.ToString(last[(string)global::g.kk.afvl()]));
 		}
 
 		// The chosen medicine with its amount, unit and route goes into the memo.

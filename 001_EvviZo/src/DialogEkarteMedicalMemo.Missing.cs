@@ -9,8 +9,7 @@ namespace EvviZo
 {
 	public partial class DialogEkarteMedicalMemo
 	{
-		// Members the other pieces of the class call; each names its callers. Those that throw
-		// NotSupportedException refuse the call.
+		// Members the other pieces of the class call; each names its callers.
 
 		// .cs:75
 		private void SetComment()
@@ -41,10 +40,17 @@ namespace EvviZo
 			SetEfficacyTypeAll();
 		}
 
-		// .cs:142 (the memo insert)
-		private string GetInsCmdConsultHistory(int history_id)
+		// .cs:142 (the memo insert): the memo becomes a comment row of its consult, in the columns the
+		// karte reads a comment by (FormConsultHistory.6.cs EditConsultComment); its values go on the
+		// command, to which the caller appends the identity select.
+		private string GetInsCmdConsultHistory(SqlCommand cmd, int history_id)
 		{
-			throw new NotSupportedException("DialogEkarteMedicalMemo.GetInsCmdConsultHistory");
+			cmd.Parameters.AddWithValue("@history_id", history_id);
+			cmd.Parameters.AddWithValue("@memo", tbx_memo.Text);
+			cmd.Parameters.AddWithValue("@co_update", Microsoft.VisualBasic.DateAndTime.Now.ToString(modMain.SQL_DB_DATETIMEFORMAT));
+			return "INSERT INTO " + modMain.TBL_COMMENT + " (" + (string)global::g.kk.ahax() + ", " + (string)global::g.kk.apgm() + ", " + (string)global::g.kk.anru() + ", " + (string)global::g.kk.afvl()
+				+ ", " + (string)global::g.kk.acso() + ", " + (string)global::g.kk.anrv() + ", " + (string)global::g.kk.anrw() + ", " + (string)global::g.kk.anom()
+				+ ") VALUES (@history_id, 0, '', @memo, '', 0, 0, @co_update);";
 		}
 
 		// .cs:490

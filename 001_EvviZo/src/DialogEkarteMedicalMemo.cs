@@ -139,7 +139,7 @@ namespace EvviZo
 
 					// The memo insert and the identity select run as one batch, so ExecuteScalar
 					// returns the new memo id that is then recorded against the editing user.
-					cmd.CommandText = GetInsCmdConsultHistory(history_id) + "select " + modMain.DB_IDENTITY;
+					cmd.CommandText = GetInsCmdConsultHistory(cmd, history_id) + "select " + modMain.DB_IDENTITY;
 					int comment_uid = Conversions.ToInteger(cmd.ExecuteScalar());
 					UpdateTBL_CONSULT_HISTORY(cmd, history_id, comment_uid);
 

@@ -289,6 +289,7 @@ namespace EvviZo
 			this.btn_ok.Size = new System.Drawing.Size(88, 28);
 			this.btn_ok.TabIndex = 27;
 			this.btn_ok.Text = "OK";
+			this.btn_ok.DialogResult = System.Windows.Forms.DialogResult.OK;
 			this.btn_ok.UseVisualStyleBackColor = true;
 			//
 			// Label1
@@ -785,13 +786,12 @@ namespace EvviZo
 			load_from_db();
 		}
 
-		// 1 while nothing is changed, 3 once an entry is edited: the OK button saves only then.
+		// 1 after a load, 2 while a record is shown, 3 once an entry is edited and not saved.
 		private int m_edit_state = 1;
 
 		private void set_edit_state(int state)
 		{
 			m_edit_state = state;
-			btn_ok.Enabled = state == 3;
 		}
 
 		/// <summary>医療記録を読み込み直す (the pet's medical-term rows, newest visit first)</summary>

@@ -558,6 +558,7 @@ namespace EvviZo
 			//
 			this.c1fg_cc_category.Location = new System.Drawing.Point(12, 1624);
 			this.c1fg_cc_category.Name = "c1fg_cc_category";
+			this.c1fg_cc_category.SelChange += new System.EventHandler(this.PhraseCategory_SelChange);
 			this.c1fg_cc_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_cc_category.TabIndex = 57;
 			//
@@ -565,6 +566,9 @@ namespace EvviZo
 			//
 			this.c1fg_cc.Location = new System.Drawing.Point(12, 1830);
 			this.c1fg_cc.Name = "c1fg_cc";
+			this.c1fg_cc.DoubleClick += new System.EventHandler(this.PhraseGrid_DoubleClick);
+			this.c1fg_cc.Enter += new System.EventHandler(this.PhraseGrid_Enter);
+			this.c1fg_cc.Leave += new System.EventHandler(this.PhraseGrid_Leave);
 			this.c1fg_cc.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_cc.TabIndex = 58;
 			//
@@ -576,6 +580,7 @@ namespace EvviZo
 			//
 			this.c1fg_sx_category.Location = new System.Drawing.Point(12, 2036);
 			this.c1fg_sx_category.Name = "c1fg_sx_category";
+			this.c1fg_sx_category.SelChange += new System.EventHandler(this.PhraseCategory_SelChange);
 			this.c1fg_sx_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_sx_category.TabIndex = 60;
 			//
@@ -583,6 +588,9 @@ namespace EvviZo
 			//
 			this.c1fg_sx.Location = new System.Drawing.Point(12, 2242);
 			this.c1fg_sx.Name = "c1fg_sx";
+			this.c1fg_sx.DoubleClick += new System.EventHandler(this.PhraseGrid_DoubleClick);
+			this.c1fg_sx.Enter += new System.EventHandler(this.PhraseGrid_Enter);
+			this.c1fg_sx.Leave += new System.EventHandler(this.PhraseGrid_Leave);
 			this.c1fg_sx.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_sx.TabIndex = 61;
 			//
@@ -594,6 +602,7 @@ namespace EvviZo
 			//
 			this.c1fg_diag_category.Location = new System.Drawing.Point(12, 2448);
 			this.c1fg_diag_category.Name = "c1fg_diag_category";
+			this.c1fg_diag_category.SelChange += new System.EventHandler(this.PhraseCategory_SelChange);
 			this.c1fg_diag_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_diag_category.TabIndex = 63;
 			//
@@ -601,6 +610,9 @@ namespace EvviZo
 			//
 			this.c1fg_diag.Location = new System.Drawing.Point(12, 2654);
 			this.c1fg_diag.Name = "c1fg_diag";
+			this.c1fg_diag.DoubleClick += new System.EventHandler(this.PhraseGrid_DoubleClick);
+			this.c1fg_diag.Enter += new System.EventHandler(this.PhraseGrid_Enter);
+			this.c1fg_diag.Leave += new System.EventHandler(this.PhraseGrid_Leave);
 			this.c1fg_diag.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_diag.TabIndex = 64;
 			//
@@ -612,6 +624,9 @@ namespace EvviZo
 			//
 			this.c1fg_treat.Location = new System.Drawing.Point(12, 2860);
 			this.c1fg_treat.Name = "c1fg_treat";
+			this.c1fg_treat.DoubleClick += new System.EventHandler(this.PhraseGrid_DoubleClick);
+			this.c1fg_treat.Enter += new System.EventHandler(this.PhraseGrid_Enter);
+			this.c1fg_treat.Leave += new System.EventHandler(this.PhraseGrid_Leave);
 			this.c1fg_treat.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_treat.TabIndex = 66;
 			//
@@ -619,6 +634,7 @@ namespace EvviZo
 			//
 			this.c1fg_treat_category.Location = new System.Drawing.Point(12, 3066);
 			this.c1fg_treat_category.Name = "c1fg_treat_category";
+			this.c1fg_treat_category.SelChange += new System.EventHandler(this.PhraseCategory_SelChange);
 			this.c1fg_treat_category.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_treat_category.TabIndex = 67;
 			//
@@ -1527,7 +1543,7 @@ namespace EvviZo
 			rtbx_objective.Focus();
 		}
 
-		// Undo: each box goes back to its text before the last insertion (else its own last edit).
+		// Undo: each box goes back to its text before the last insertion into it.
 		private void Fn(object sender, EventArgs e)
 		{
 			UndoBox(tbx_subjective);
@@ -1580,9 +1596,7 @@ namespace EvviZo
 				box.SelectionStart = Math.Min(_undoSelectionStart, box.TextLength);
 				_undoText = null;
 				_undoBox = null;
-				return;
 			}
-			box.Undo();
 		}
 
 		// The chosen medicine with its amount, unit and route, as one entry.
@@ -1774,10 +1788,38 @@ namespace EvviZo
 			}
 		}
 
-		// The load steps of the form: phrases, medicines, then their efficacy kinds.
+		// The load steps of the form: phrases (each section's categories listed on its tab, when the
+		// phrase tables were read), medicines, then their efficacy kinds.
 		private void wcm()
 		{
 			LoadPhraseTables();
+			if (_categoryTable.Columns.Count == 0)
+			{
+				return;
+			}
+			FillCategoryGrid(c1fg_cc_category, _categoryCc);
+			FillCategoryGrid(c1fg_sx_category, _categorySx);
+			FillCategoryGrid(c1fg_diag_category, _categoryDiag);
+			FillCategoryGrid(c1fg_treat_category, _categoryTreat);
+		}
+
+		// The chosen category's phrases in the list of its tab.
+		private void PhraseCategory_SelChange(object sender, EventArgs e)
+		{
+			C1.Win.C1FlexGrid.C1FlexGrid grid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
+			if (grid.Row < grid.Rows.Fixed || !Information.IsNumeric(grid[grid.Row, 0]))
+			{
+				return;
+			}
+			int sub = Conversions.ToInteger(grid[grid.Row, 0]);
+			if (grid == c1fg_cc_category)
+				FillPhraseGrid(c1fg_cc, _categoryCc, sub);
+			else if (grid == c1fg_sx_category)
+				FillPhraseGrid(c1fg_sx, _categorySx, sub);
+			else if (grid == c1fg_diag_category)
+				FillPhraseGrid(c1fg_diag, _categoryDiag, sub);
+			else
+				FillPhraseGrid(c1fg_treat, _categoryTreat, sub);
 		}
 
 		private void wct()
@@ -1830,14 +1872,15 @@ namespace EvviZo
 			}
 		}
 
-		// The phrase of the grid's current cell goes into the box at its caret.
+		// The phrase of the chosen row (FillPhraseGrid's third column) goes into the box at its caret;
+		// the box's text before it is kept for its undo button.
 		private void a(C1.Win.C1FlexGrid.C1FlexGrid grid, TextBoxBase box)
 		{
-			if (box == null || grid.Row < grid.Rows.Fixed || grid.Col < 0)
+			if (box == null || grid.Row < grid.Rows.Fixed)
 			{
 				return;
 			}
-			box.SelectedText = Conversions.ToString(grid[grid.Row, grid.Col]);
+			InsertText(box, Conversions.ToString(grid[grid.Row, 2]));
 		}
 
 		// EM_GETLINECOUNT of the measuring box: its number of lines.

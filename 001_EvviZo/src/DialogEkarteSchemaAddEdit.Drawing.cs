@@ -56,7 +56,6 @@ namespace EvviZo
 		private List<SchemaShape> __Shapes = new List<SchemaShape>();
 		private SchemaShape __DrawingShape;
 		private SchemaShape __SelectedShape;
-		private Point __MovePoint;
 
 		// Draws the schema and, while the drawing is shown (rbtn_anno_off not chosen), its objects.
 		private void Redraw_Schema()

@@ -125,7 +125,6 @@ namespace EvviZo
 			this.Label6 = new Label();
 			this.Label7 = new Label();
 			this.lbl_p1_user_img_count = new Label();
-			this.CurrentThumbControl = new Button();
 			this.__pnl_textedit = new Panel();
 			this.__pbx_annotation_color = new PictureBox();
 			this.Panel2.SuspendLayout();
@@ -682,7 +681,7 @@ namespace EvviZo
 			//
 			// ContextMenuStrip1
 			//
-			this.ContextMenuStrip1.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { this.context_item_movefront, this.context_item_moveforwardone, this.context_item_movebackone, this.context_item_moveback, this.context_item_delete });
+			this.ContextMenuStrip1.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { this.context_item_movefront, this.context_item_moveforwardone, this.context_item_movebackone, this.context_item_moveback, this.context_item_delete, this.context_item_textsetting });
 			this.ContextMenuStrip1.Name = "ContextMenuStrip1";
 			this.context_item_movefront.Name = "context_item_movefront";
 			this.context_item_movefront.Text = "最前面へ移動";
@@ -694,6 +693,9 @@ namespace EvviZo
 			this.context_item_moveback.Text = "最背面へ移動";
 			this.context_item_delete.Name = "context_item_delete";
 			this.context_item_delete.Text = "削除";
+			this.context_item_textsetting.Name = "context_item_textsetting";
+			this.context_item_textsetting.Text = "テキスト設定";
+			this.context_item_textsetting.Click += new System.EventHandler(this.btn_textedit_Click);
 			//
 			// VScrollBar1
 			//
@@ -835,14 +837,6 @@ namespace EvviZo
 			this.lbl_p1_user_img_count.Name = "lbl_p1_user_img_count";
 			this.lbl_p1_user_img_count.Size = new System.Drawing.Size(100, 20);
 			//
-			// CurrentThumbControl
-			//
-			this.CurrentThumbControl.Location = new System.Drawing.Point(708, 2310);
-			this.CurrentThumbControl.Name = "CurrentThumbControl";
-			this.CurrentThumbControl.Size = new System.Drawing.Size(88, 28);
-			this.CurrentThumbControl.TabIndex = 95;
-			this.CurrentThumbControl.UseVisualStyleBackColor = true;
-			//
 			// __pnl_textedit
 			//
 			this.__pnl_textedit.Location = new System.Drawing.Point(12, 2368);
@@ -872,7 +866,6 @@ namespace EvviZo
 			this.ClientSize = new System.Drawing.Size(820, 2500);
 			this.Controls.Add(this.__pbx_annotation_color);
 			this.Controls.Add(this.__pnl_textedit);
-			this.Controls.Add(this.CurrentThumbControl);
 			this.Controls.Add(this.lbl_p1_user_img_count);
 			this.Controls.Add(this.Label7);
 			this.Controls.Add(this.Label6);
@@ -1031,7 +1024,7 @@ namespace EvviZo
 			Redraw_Schema();
 		}
 
-		// The line follows the mouse; the chosen object is moved with it in select mode.
+		// The object being drawn follows the mouse.
 		private void ImageKit1_MouseMove(object sender, MouseEventArgs e)
 		{
 			if (e.Button != MouseButtons.Left)
@@ -1048,17 +1041,6 @@ namespace EvviZo
 				{
 					__DrawingShape.Points[1] = e.Location;
 				}
-				Redraw_Schema();
-			}
-			else if (CurrentDrawMode == DrawMode.Select && __SelectedShape != null)
-			{
-				for (int p_index = 0; p_index < __SelectedShape.Points.Count; p_index++)
-				{
-					Point p_point = __SelectedShape.Points[p_index];
-					p_point.Offset(e.X - __MovePoint.X, e.Y - __MovePoint.Y);
-					__SelectedShape.Points[p_index] = p_point;
-				}
-				__MovePoint = e.Location;
 				Redraw_Schema();
 			}
 		}
@@ -1084,7 +1066,6 @@ namespace EvviZo
 			if (CurrentDrawMode == DrawMode.Select || e.Button == MouseButtons.Right)
 			{
 				__SelectedShape = Shape_At(e.Location);
-				__MovePoint = e.Location;
 				Redraw_Schema();
 				return;
 			}
@@ -1095,16 +1076,12 @@ namespace EvviZo
 			}
 		}
 
-		// Delete deletes the chosen object; Ctrl+Z takes back the last one drawn.
+		// The Delete key deletes the chosen object, as the menu's delete does.
 		private void ImageKit1_KeyDown(object sender, KeyEventArgs e)
 		{
 			if (e.KeyCode == Keys.Delete)
 			{
 				context_item_delete_Click(sender, e);
-			}
-			else if (e.KeyCode == Keys.Z && e.Control)
-			{
-				btn_undo_annotation_Click(sender, e);
 			}
 		}
 
@@ -1160,14 +1137,14 @@ namespace EvviZo
 			Add_Text(new Point(__SchemaImage.Width / 2, __SchemaImage.Height / 2), p_term);
 		}
 
-		// The terms of a category: no piece reads the medical terms or fills their categories, so
-		// there is nothing to list.
+		// The terms of a category: no piece reads the medical terms (the list's term column, kk.aecd,
+		// is read by no loader of terms) or fills __MedTermCategories, so there is nothing to list.
 		private void cbbx_med_term_category_SelectedIndexChanged(object sender, EventArgs e)
 		{
 		}
 
-		// The schemas of one animal or kind: the list of the other schemas is read by no piece and
-		// its kind column is nowhere named, so these show nothing of their own.
+		// The built-in schemas of one animal or kind: no piece reads that list (__SchemaList_All,
+		// __schema_csv_count) or names its kind column, so these show nothing of their own.
 		private void btn_p1_category_dog_Click(object sender, EventArgs e)
 		{
 		}
@@ -1294,7 +1271,6 @@ namespace EvviZo
 		{
 			Height = FORM_HEIGHT_1;
 			CurrentDrawMode = DrawMode.Select;
-			__AnnotationColor = Color.Red;
 			__VScrollBarValue = VSCROLLBAR_VALUE_DEFAULT;
 			cbbx_fontname.Items.Clear();
 			foreach (FontFamily p_family in FontFamily.Families)
@@ -1350,16 +1326,16 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// Reads the pet's own schema images (not deleted) from the schema table.
+		/// Reads the user's own schema images (not deleted) from the user schema table; their number
+		/// is in its pet_id column, as the user image's delete (btn_p1_category_Click) reads it.
 		/// </summary>
 		private void bw_load_user_schema()
 		{
 			DataTable p_table = new DataTable();
 			try
 			{
-				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where pet_id = @pet_id and del_flg = 0", global::w.ac.tsd))
+				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where del_flg = 0", global::w.ac.tsd))
 				{
-					p_adapter.SelectCommand.Parameters.AddWithValue("@pet_id", __Pet_id);
 					p_adapter.Fill(p_table);
 				}
 			}
@@ -1397,7 +1373,7 @@ namespace EvviZo
 							break;
 						}
 					}
-					SchemaControl p_control = new SchemaControl(Conversions.ToInteger(p_row[0]), p_image);
+					SchemaControl p_control = new SchemaControl(Conversions.ToInteger(p_table.Columns.Contains("pet_id") ? p_row["pet_id"] : p_row[0]), p_image);
 					p_control.SelectThumb += pnl_thumbnail_Control_Click;
 					p_control.DoubleClickThumb += pnl_thumbnail_Control_DoubleClick;
 					p_control.Panel.Left = 2;
@@ -1418,10 +1394,10 @@ namespace EvviZo
 			}
 		}
 
-		// The add button works while the user images can still be added.
+		// The number of the user images is shown; no piece gives a limit to it, so they can always be added.
 		private bool Check_User_Image_Count()
 		{
-			Get_User_Image_Count();
+			lbl_p1_user_img_count.Text = Conversions.ToString(Get_User_Image_Count());
 			return true;
 		}
 

@@ -46,8 +46,8 @@ namespace EvviZo.Tests.Jobs
 		}
 
 		// Shows the dialog as its karte button does and works it once it is up; its message boxes are
-		// answered yes (its confirmations go on, its notices just close).
-		private static List<Form> ShowAnsweringYes(Form dialog, Action work)
+		// answered yes (its confirmations go on, its notices just close), its other dialogs by answer.
+		private static List<Form> ShowAnsweringYes(Form dialog, Action work, Action<Form> answer = null)
 		{
 			dialog.Shown += (s, e) => work();
 			List<Form> seen = null;
@@ -55,7 +55,7 @@ namespace EvviZo.Tests.Jobs
 			{
 				using (ModalCloser closer = new ModalCloser())
 				{
-					closer.OnSeen = f => { if (f.GetType().Name == "MessageBoxForm") f.DialogResult = DialogResult.Yes; };
+					closer.OnSeen = f => { if (f.GetType().Name == "MessageBoxForm") f.DialogResult = DialogResult.Yes; else if (answer != null) answer(f); };
 					dialog.ShowDialog();
 					seen = closer.Seen;
 				}
@@ -246,17 +246,48 @@ namespace EvviZo.Tests.Jobs
 			Assert.False(soap.isEdited);
 		}
 
-		// The memo has its title; adding with no medicine chosen is told, a medicine goes in at the
-		// memo's caret and undo takes it back; OK, confirmed, saves to the tables of w.ac.
+		// The memo has its title; a phrase of the chief complaint's tab goes in at the memo's caret;
+		// adding with no medicine chosen is told, a medicine goes in and undo takes it back; the
+		// previous memo and OK, confirmed, read and save the comments of w.ac.
 		[Fact]
-		public void MemoTakesAMedicineAndSavesUpToTheSettings()
+		public void MemoTakesAPhraseAndAMedicineAndSavesUpToTheSettings()
 		{
+			// The phrase masters as the master database gives them (its connection is in w.ac).
+			DataTable categories = new DataTable();
+			categories.Columns.Add("GRP_ID", typeof(int));
+			categories.Columns.Add("CATEGORY_ID", typeof(int));
+			categories.Columns.Add("CATEGORY_NAME");
+			categories.Columns.Add("CATEGORY_SORT", typeof(int));
+			categories.Rows.Add(10, 1, "一般状態", 1);
+			categories.Rows.Add(20, 5, "消化器", 1);
+			DataTable items = new DataTable();
+			foreach (string column in new[] { "GRP_ID", "ITEM_CATEGORY_ID", "ITEM_ID", "ITEM_NO", "ITEM_SORT" })
+				items.Columns.Add(column, typeof(int));
+			items.Columns.Add("ITEM_TEXT");
+			items.Columns.Add("ITEM_FLAG", typeof(bool));
+			items.Rows.Add(10, 1, 100, 1, 1, "元気★あり", false);
+			items.Rows.Add(10, 1, 101, 2, 2, "食欲なし", false);
+			items.Rows.Add(20, 5, 102, 1, 1, "下痢", false);
 			DialogEkarteMedicalMemo memo = new DialogEkarteMedicalMemo(7, 3, "2026/08/01");
-			string title = null, added = null, undone = null;
+			Reflect.Set(memo, "_dtMemoCategory", categories);
+			Reflect.Set(memo, "_dtMemoItem", items);
+			string title = null, phrased = null, added = null, undone = null;
+			int listed = 0;
 			List<Form> seen = ShowAnsweringYes(memo, () =>
 			{
 				title = memo.Text;
 				TextBox box = Control<TextBox>(memo, "tbx_memo");
+				box.Text = "経過観察 ";
+				box.SelectionStart = box.TextLength;
+				// The tabs' categories as Load lists them (Load stops before, at the template's columns in
+				// modHorseKarte, which have no value).
+				Reflect.Call(memo, "SetMedicalGrid");
+				C1.Win.C1FlexGrid.C1FlexGrid phrases = Control<C1.Win.C1FlexGrid.C1FlexGrid>(memo, "c1fg_cc");
+				Control<C1.Win.C1FlexGrid.C1FlexGrid>(memo, "c1fg_cc_category").Row = 1;
+				listed = phrases.Rows.Count - phrases.Rows.Fixed;
+				phrases.Row = 1;
+				Reflect.Call(phrases, "OnDoubleClick", EventArgs.Empty);
+				phrased = box.Text;
 				box.Text = "経過観察 ";
 				box.SelectionStart = box.TextLength;
 				Control<Button>(memo, "btn_medicine_add").PerformClick();
@@ -269,24 +300,30 @@ namespace EvviZo.Tests.Jobs
 				Control<Button>(memo, "btn_undo").PerformClick();
 				undone = box.Text;
 				Control<Button>(memo, "btn_medicine_add").PerformClick();
+				Control<Button>(memo, "btn_last_do").PerformClick();
 				Control<Button>(memo, "btn_ok").PerformClick();
 			});
 
 			Assert.Equal("診療メモ", title);
+			Assert.Equal(2, listed);
+			Assert.Equal("経過観察 元気あり", phrased);
 			Assert.Equal("経過観察 ネオメドロール 1滴 点眼", added);
 			Assert.Equal("経過観察 ", undone);
 			Assert.Contains("薬剤を選択してください。", Messages(seen));
+			Assert.Contains("前回のメモを読み込めませんでした。\r\n" + Reflect.WacStop, Messages(seen));
 			Assert.Contains(modMain.MESSAGE_EKARTE_20 + Reflect.WacStop, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
 		}
 
 		// The record of the day shown: a time that is none is told, 9:30 is written out, and the new
-		// record (what the add button saves behind its licence check) goes to the consult of w.ac.
+		// record (what the add button saves behind its licence check) goes to the consult of w.ac;
+		// OK hands the karte OK, which reads the day again.
 		[Fact]
 		public void MedicalRecordChecksTheTimeAndSavesUpToTheSettings()
 		{
 			DialogEkarteMedicalRecord record = new DialogEkarteMedicalRecord(7, "2026/08/01");
 			string day = null, time = null;
+			DialogResult answer = DialogResult.None;
 			List<Form> seen;
 			Reflect.ShowDialogWorked(record, () =>
 			{
@@ -300,6 +337,8 @@ namespace EvviZo.Tests.Jobs
 				Control<TextBox>(record, "tbx_text").Text = "体重測定";
 				Control<TextBox>(record, "tbx_bw").Text = "4.2";
 				Reflect.Call(record, "save_medical_record", new object[] { null });
+				Control<Button>(record, "btn_ok").PerformClick();
+				answer = record.DialogResult;
 			}, out seen);
 
 			Assert.Equal("2026/08/01", day);
@@ -307,10 +346,12 @@ namespace EvviZo.Tests.Jobs
 			Assert.Contains(Messages(seen), m => m.StartsWith("時刻を正しく入力してください。"));
 			Assert.EndsWith(Reflect.WacStop, Messages(seen).Last());
 			Assert.False(record._is_ok);
+			Assert.Equal(DialogResult.OK, answer);
 		}
 
-		// Next with no schema chosen is told; the user's schema is chosen and drawn on (a rectangle,
-		// a line taken back), and its add, confirmed, saves to the schema table of w.ac.
+		// Next with no schema chosen is told; the user's schema is chosen and drawn on (a rectangle in
+		// the pen's black, a line taken back, a text whose words the menu's text setting changes), and
+		// its add, confirmed, saves to the schema table of w.ac.
 		[Fact]
 		public void SchemaIsDrawnOnAndSavedUpToTheSettings()
 		{
@@ -327,7 +368,9 @@ namespace EvviZo.Tests.Jobs
 			DialogEkarteSchemaAddEdit schema = new DialogEkarteSchemaAddEdit(3, 7, "2026/08/01");
 			bool onDrawPage = false;
 			int drawn = 0;
+			string text = null;
 			System.Drawing.Color edge = System.Drawing.Color.Empty;
+			Queue<string> words = new Queue<string>(new[] { "腫瘤", "腫瘤 2cm" });
 			List<Form> seen = ShowAnsweringYes(schema, () =>
 			{
 				Control<Button>(schema, "btn_p1_next").PerformClick();
@@ -348,13 +391,28 @@ namespace EvviZo.Tests.Jobs
 				Control<Button>(schema, "btn_undo_annotation").PerformClick();
 				drawn = ((System.Collections.ICollection)Reflect.Get(schema, "__Shapes")).Count;
 				edge = ((System.Drawing.Bitmap)kit.Image).GetPixel(10, 25);
+				Control<Button>(schema, "btn_anno_text").PerformClick();
+				Reflect.Call(kit, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, 1, 20, 50, 0));
+				Reflect.Call(kit, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, 1, 20, 50, 0));
+				((ToolStripMenuItem)Reflect.Get(schema, "context_item_textsetting")).PerformClick();
+				object shapes = Reflect.Get(schema, "__Shapes");
+				text = (string)Reflect.Get(((System.Collections.IList)shapes)[1], "Text");
 				Control<Button>(schema, "btn_p2_add").PerformClick();
+			}, f =>
+			{
+				// The schema's text dialog takes the words and OK.
+				if (f is DialogEkarteSchemaTextEdit)
+				{
+					Control<RichTextBox>(f, "rtbx_edittext").Text = words.Dequeue();
+					Control<Button>(f, "btn_ok").PerformClick();
+				}
 			});
 
 			Assert.Contains("シェーマを選択してください。", Messages(seen));
 			Assert.True(onDrawPage);
 			Assert.Equal(1, drawn);
-			Assert.Equal(System.Drawing.Color.Red.ToArgb(), edge.ToArgb());
+			Assert.Equal(System.Drawing.Color.Black.ToArgb(), edge.ToArgb());
+			Assert.Equal("腫瘤 2cm", text);
 			Assert.EndsWith(Reflect.WacStop, Messages(seen).Last());
 		}
 	}
