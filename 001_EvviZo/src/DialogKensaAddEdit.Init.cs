@@ -286,6 +286,7 @@ namespace EvviZo
 			//
 			this.rbtn_user.Location = new System.Drawing.Point(390, 368);
 			this.rbtn_user.Name = "rbtn_user";
+			this.rbtn_user.Text = "ユーザー";
 			this.rbtn_user.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_user.TabIndex = 31;
 			this.rbtn_user.UseVisualStyleBackColor = true;
@@ -294,6 +295,7 @@ namespace EvviZo
 			//
 			this.rbtn_cat.Location = new System.Drawing.Point(516, 368);
 			this.rbtn_cat.Name = "rbtn_cat";
+			this.rbtn_cat.Text = "猫";
 			this.rbtn_cat.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_cat.TabIndex = 32;
 			this.rbtn_cat.UseVisualStyleBackColor = true;
@@ -302,6 +304,7 @@ namespace EvviZo
 			//
 			this.rbtn_dog.Location = new System.Drawing.Point(642, 368);
 			this.rbtn_dog.Name = "rbtn_dog";
+			this.rbtn_dog.Text = "犬";
 			this.rbtn_dog.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_dog.TabIndex = 33;
 			this.rbtn_dog.UseVisualStyleBackColor = true;
@@ -514,44 +517,107 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// 検査の様式: 選んだ様式の項目を入力欄に並べる
 		private void Wg(object sender, EventArgs e)
 		{
+			format_index = cbbx_format.SelectedIndex;
+			if (format_index < 0 || format_index >= format_real_numbers.Count)
+			{
+				return;
+			}
+			format_number = Conversions.ToInteger(format_real_numbers[format_index]);
+			ShowFormatItems(format_real_numbers[format_index]);
 		}
 
+		// 入力欄の選択は結果の列に置く
 		private void W8(object sender, EventArgs e)
 		{
+			C1FlexGrid grid = C1FlexGrid_kn_input;
+			if (grid.Row >= grid.Rows.Fixed && grid.Cols.Count > COL_VALUE && grid.Col != COL_VALUE)
+			{
+				grid.Col = COL_VALUE;
+			}
 		}
 
+		// 入力を終えた結果は前後の空白を除いて残し、変更ありとする
 		private void v(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
 		{
+			C1FlexGrid grid = C1FlexGrid_kn_input;
+			if (e.Row < grid.Rows.Fixed || e.Col != COL_VALUE)
+			{
+				return;
+			}
+			grid[e.Row, e.Col] = Conversions.ToString(grid[e.Row, e.Col]).Trim();
+			is_changed = true;
 		}
 
+		// 入力欄を離れるときは入力中の値を確定する
 		private void We(object sender, EventArgs e)
 		{
+			C1FlexGrid_kn_input.FinishEditing();
 		}
 
+		// 結果の欄を押すとその欄の入力を始める
 		private void E(object sender, MouseEventArgs e)
 		{
+			C1FlexGrid grid = C1FlexGrid_kn_input;
+			C1.Win.C1FlexGrid.HitTestInfo hit = grid.HitTest(e.X, e.Y);
+			if (e.Button == MouseButtons.Left && hit.Row >= grid.Rows.Fixed && hit.Column == COL_VALUE)
+			{
+				grid.Select(hit.Row, hit.Column);
+				grid.StartEditing(hit.Row, hit.Column);
+			}
 		}
 
+		// 時刻: 時刻として読めるものは HH:mm に揃え、読めないものは消す
 		private void Wh(object sender, EventArgs e)
 		{
+			global::w.e.ChangeControlBackColor_Leave(sender, e);
+			string text = C1TextBox_kensa_time.Text.Trim();
+			if (text == "")
+			{
+				return;
+			}
+			C1TextBox_kensa_time.Text = Information.IsDate(text) ? Conversions.ToDate(text).ToString("HH:mm") : "";
 		}
 
 		private void WW(object sender, EventArgs e)
 		{
+			global::w.e.ChangeControlBackColor_Enter(sender, e);
+			C1TextBox_kensa_time.SelectAll();
 		}
 
 		private void i(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				SendKeys.Send((string)global::g.kk.abos());
+			}
 		}
 
+		// 評価: 選んだ評価を評価の欄に写し、表示用の一覧と揃える
 		private void W7(object sender, EventArgs e)
 		{
+			if (cbbx_eval.SelectedIndex < 0)
+			{
+				return;
+			}
+			kensa_eval_id = cbbx_eval.SelectedIndex;
+			tbx_eval.Text = cbbx_eval.Text;
+			if (cbbx_eval_disp.Items.Count > cbbx_eval.SelectedIndex && cbbx_eval_disp.SelectedIndex != cbbx_eval.SelectedIndex)
+			{
+				cbbx_eval_disp.SelectedIndex = cbbx_eval.SelectedIndex;
+			}
 		}
 
 		private void l(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == '\r')
+			{
+				e.Handled = true;
+				SendKeys.Send((string)global::g.kk.abos());
+			}
 		}
 
 		private void __n5feceb66ffc86f38d952786c(object sender, EventArgs e)
@@ -561,16 +627,50 @@ namespace EvviZo
 			Close();
 		}
 
+		// 基準値: ユーザー設定の基準値 (検査担当者マスタで使うとした欄) から選ぶ
 		private void WQ(object sender, EventArgs e)
 		{
+			cbbx_typical_category.Enabled = rbtn_user.Checked;
+			if (!rbtn_user.Checked)
+			{
+				return;
+			}
+			cbbx_typical_category.Items.Clear();
+			cbbx_typical_category.Text = "";
+			try
+			{
+				LoadUserIndexRows();
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			foreach (DataRow row in user_index_rows.Values)
+			{
+				if (Information.IsDBNull(row["is_use"]) || Conversions.ToBoolean(row["is_use"]))
+				{
+					cbbx_typical_category.Items.Add(Conversions.ToString(row["name1"]));
+				}
+			}
 		}
 
+		// 基準値: 猫の基準値
 		private void Wb(object sender, EventArgs e)
 		{
+			if (rbtn_cat.Checked)
+			{
+				cbbx_typical_category.Text = rbtn_cat.Text;
+			}
 		}
 
+		// 基準値: 犬の基準値
 		private void WF(object sender, EventArgs e)
 		{
+			if (rbtn_dog.Checked)
+			{
+				cbbx_typical_category.Text = rbtn_dog.Text;
+			}
 		}
 
 		private void esp(object sender, EventArgs e)
@@ -580,12 +680,96 @@ namespace EvviZo
 			Close();
 		}
 
+		// 表示用の評価の一覧: 選んだものを評価に写す
 		private void Wv(object sender, EventArgs e)
 		{
+			int index = cbbx_eval_disp.SelectedIndex;
+			if (index >= 0 && index < cbbx_eval.Items.Count && cbbx_eval.SelectedIndex != index)
+			{
+				cbbx_eval.SelectedIndex = index;
+			}
 		}
 
+		// 入力中の Enter は次の項目の結果へ (最後の項目なら次の入力へ)
 		private void w(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
 		{
+			if (e.KeyCode != Keys.Return)
+			{
+				return;
+			}
+			C1FlexGrid grid = C1FlexGrid_kn_input;
+			e.Handled = true;
+			grid.FinishEditing();
+			if (e.Row + 1 < grid.Rows.Count)
+			{
+				grid.Select(e.Row + 1, COL_VALUE);
+			}
+			else
+			{
+				SelectNextControl(grid, true, true, true, true);
+			}
+		}
+
+		// 入力欄の列: 項目名、結果、単位、項目の番号 (隠す)
+		private const int COL_NAME = 0;
+		private const int COL_VALUE = 1;
+		private const int COL_UNIT = 2;
+		private const int COL_KEY = 3;
+
+		/// <summary>
+		/// 様式 (検査様式マスタの CRC_KEY) の項目を表示順に並べる。
+		/// </summary>
+		private void ShowFormatItems(string format_key)
+		{
+			C1FlexGrid grid = C1FlexGrid_kn_input;
+			grid.Rows.Count = 1;
+			grid.Rows.Fixed = 1;
+			grid.Cols.Count = 4;
+			grid.Cols.Fixed = 0;
+			grid[0, COL_NAME] = "項目";
+			grid[0, COL_VALUE] = "結果";
+			grid[0, COL_UNIT] = "単位";
+			grid.Cols[COL_NAME].AllowEditing = false;
+			grid.Cols[COL_UNIT].AllowEditing = false;
+			grid.Cols[COL_KEY].Visible = false;
+			if (!dt_exam_format.Columns.Contains("CRC_KEY"))
+			{
+				return;
+			}
+			string sort = dt_exam_format.Columns.Contains("DISPLAY_NO") ? "DISPLAY_NO" : "";
+			foreach (DataRow row in dt_exam_format.Select("CRC_KEY = " + format_key, sort))
+			{
+				string key = Conversions.ToString(row["ITEM_KEY"]);
+				int r = grid.Rows.Count;
+				grid.Rows.Count = r + 1;
+				grid[r, COL_NAME] = Conversions.ToString(row["KENSA_ITEM_NAME"]);
+				grid[r, COL_VALUE] = "";
+				grid[r, COL_UNIT] = row.Table.Columns.Contains("UNIT") ? Conversions.ToString(row["UNIT"]) : "";
+				grid[r, COL_KEY] = key;
+			}
+		}
+
+		// 様式の一覧 (様式の名前と CRC_KEY)
+		private void LoadFormatList()
+		{
+			cbbx_format.Items.Clear();
+			format_real_numbers.Clear();
+			format_virtual_numbers.Clear();
+			if (!dt_exam_format.Columns.Contains("CRC_KEY") || !dt_exam_format.Columns.Contains("KENSA_NAME"))
+			{
+				return;
+			}
+			foreach (DataRow row in dt_exam_format.Rows)
+			{
+				string key = Conversions.ToString(row["CRC_KEY"]);
+				if (!format_real_numbers.Contains(key))
+				{
+					format_real_numbers.Add(key);
+					format_virtual_numbers.Add(row.Table.Columns.Contains("INTERNAL_FORMAT_NUM") ? Conversions.ToString(row["INTERNAL_FORMAT_NUM"]) : key);
+					cbbx_format.Items.Add(Conversions.ToString(row["KENSA_NAME"]));
+				}
+			}
+			format_count = format_real_numbers.Count;
 		}
 
 		/// <summary>
@@ -637,7 +821,12 @@ namespace EvviZo
 		{
 			btn_add.Visible = kensa_id == -1;
 			btn_edit.Visible = kensa_id != -1;
+			lbl_kensa_date.Text = kensa_date;
+			kensa_age = GetKensaAge();
+			lbl_kensa_age.Text = kensa_age;
+			cbbx_typical_category.Enabled = false;
 			LoadExamFormat();
+			LoadFormatList();
 			if (kensa_id != -1)
 			{
 				LoadKensaData(kensa_id);
@@ -647,25 +836,112 @@ namespace EvviZo
 				kensa_finding = kensadata.kensa_finding;
 				kensa_comment = kensadata.kensa_comment;
 				kensa_typical_category = kensadata.kensa_typical_category;
+				kensa_sp1_8 = kensadata.kensa_sp1_8;
 			}
 			C1TextBox_kensa_time.Text = kensa_time;
 			tbx_comment.Text = kensa_comment;
+			tbx_eval.Text = kensa_eval;
+			tbx_kensa_findings.Text = kensa_finding;
+			cbbx_typical_category.Text = kensa_typical_category;
+			TextBox[] sp = SpBoxes();
+			for (int n = 0; kensa_sp1_8 != null && n < sp.Length && n < kensa_sp1_8.Length; n++)
+			{
+				sp[n].Text = kensa_sp1_8[n];
+			}
+			if (cbbx_format.Items.Count > 0)
+			{
+				cbbx_format.SelectedIndex = 0;
+			}
+		}
+
+		private TextBox[] SpBoxes()
+		{
+			return new TextBox[] { tbx_kensa_sp1, tbx_kensa_sp2, tbx_kensa_sp3, tbx_kensa_sp4, tbx_kensa_sp5, tbx_kensa_sp6, tbx_kensa_sp7, tbx_kensa_sp8 };
+		}
+
+		// 検査日の年齢 (生年月日が年だけ、年月だけのときは 1 月 1 日、1 日として数える)
+		private string GetKensaAge()
+		{
+			string birth = setting == null ? "" : setting.F;
+			if (string.IsNullOrEmpty(birth))
+			{
+				return "";
+			}
+			string[] parts = birth.Split('/');
+			if (parts.Length == 1)
+			{
+				birth = parts[0] + "/01/01";
+			}
+			else if (parts.Length == 2)
+			{
+				birth = parts[0] + "/" + parts[1] + "/01";
+			}
+			if (!Information.IsDate(birth))
+			{
+				return "";
+			}
+			DateTime day = Information.IsDate(kensa_date) ? Conversions.ToDate(kensa_date) : DateTime.Today;
+			string[] age = global::w.e.GetAgeAndMonth(Conversions.ToDate(birth), day);
+			if (age[0] == "")
+			{
+				return "";
+			}
+			return age[0] == "0" ? age[1] + "ヶ月" : age[0] + "才" + age[1] + "ヶ月";
 		}
 
 		/// <summary>
-		/// Copies the entries into the public fields and kensadata, which the karte writes from.
+		/// Copies the entries into the public fields and kensadata, which the karte writes from: the time, age,
+		/// evaluation, findings (the checked findings, then the text), comment, the eight special items, the
+		/// typical category and the results entered for the format's items.
 		/// </summary>
 		private void StoreInput()
 		{
+			C1FlexGrid_kn_input.FinishEditing();
 			kensa_time = C1TextBox_kensa_time.Text;
 			kensa_comment = tbx_comment.Text;
-			kensa_eval = cbbx_eval.Text;
+			kensa_eval = tbx_eval.Text;
+			List<string> findings = new List<string>();
+			foreach (CheckBox finding in new CheckBox[] { cbx_finding1, cbx_finding2, cbx_finding3, cbx_finding4, cbx_finding5, cbx_finding6, cbx_finding7, cbx_finding8, cbx_finding9, cbx_finding10, cbx_finding11, cbx_finding12, cbx_finding13, cbx_finding14 })
+			{
+				if (finding.Checked && finding.Text != "")
+				{
+					findings.Add(finding.Text);
+				}
+			}
+			if (tbx_kensa_findings.Text != "")
+			{
+				findings.Add(tbx_kensa_findings.Text);
+			}
+			kensa_finding = string.Join(Environment.NewLine, findings.ToArray());
+			List<string> sp = new List<string>();
+			foreach (TextBox box in SpBoxes())
+			{
+				sp.Add(box.Text);
+			}
+			kensa_sp1_8 = sp.ToArray();
 			kensa_typical_category = cbbx_typical_category.Text;
+			kensa_datalist.Clear();
+			kensa_data_newitem.Clear();
+			C1FlexGrid grid = C1FlexGrid_kn_input;
+			for (int r = grid.Rows.Fixed; r < grid.Rows.Count && grid.Cols.Count > COL_KEY; r++)
+			{
+				string value = Conversions.ToString(grid[r, COL_VALUE]);
+				kensa_datalist.Add(value);
+				if (value != "")
+				{
+					kensa_data_newitem.Add(new string[] { Conversions.ToString(grid[r, COL_KEY]), Conversions.ToString(grid[r, COL_NAME]), value, Conversions.ToString(grid[r, COL_UNIT]) });
+				}
+			}
 			kensadata.kensa_date = kensa_date;
 			kensadata.kensa_time = kensa_time;
+			kensadata.kensa_age = kensa_age;
+			kensadata.kensa_eval_id = kensa_eval_id;
 			kensadata.kensa_eval = kensa_eval;
+			kensadata.kensa_finding = kensa_finding;
 			kensadata.kensa_comment = kensa_comment;
+			kensadata.kensa_sp1_8 = kensa_sp1_8;
 			kensadata.kensa_typical_category = kensa_typical_category;
+			kensadata.kensa_datalist = new List<string>(kensa_datalist);
 		}
 
 		/// <summary>

@@ -1,0 +1,63 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Windows.Forms;
+using EvviZo;
+using Xunit;
+
+namespace EvviZo.Tests.Jobs
+{
+	// The e-karte's exam dialogs and the print settings of the exams, the karte and the spec sheet, opened
+	// as their callers open them: each takes entries through its controls and hands back, saves or prints
+	// them, up to the settings class (w.ac) where it reads the database, the registry or the layouts.
+	public class ExamAndPrintSettingTests
+	{
+		private static global::w.x Pet(string birthday)
+		{
+			global::w.x pet = new global::w.x();
+			pet.w = 7;
+			pet.F = birthday;
+			return pet;
+		}
+
+		// The texts of the message boxes among the modal forms seen.
+		private static string[] Messages(List<Form> seen)
+		{
+			return seen.Where(f => f.GetType().Name == "MessageBoxForm").Select(Reflect.MessageOf).ToArray();
+		}
+
+		private static void Leave(Control box, string text)
+		{
+			box.Text = text;
+			Reflect.Call(box, "OnLeave", EventArgs.Empty);
+		}
+
+		// 項目別検査: a time that reads as no time is cleared; the time, comment and special item go back to
+		// the karte with the pet's age on the exam day. Its formats are read from w.ac as it loads.
+		[Fact]
+		public void BloodExamHandsBackItsEntries()
+		{
+			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", Pet("2020/04/10"));
+			string cleared = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				Leave(dialog.C1TextBox_kensa_time, "25:70");
+				cleared = dialog.C1TextBox_kensa_time.Text;
+				Leave(dialog.C1TextBox_kensa_time, "9:5");
+				dialog.tbx_comment.Text = "溶血あり";
+				dialog.tbx_kensa_sp1.Text = "絶食";
+				dialog.btn_add.PerformClick();
+			}, out List<Form> seen);
+
+			Assert.Empty(stops);
+			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
+			Assert.Equal("", cleared);
+			Assert.True(dialog.is_registered);
+			Assert.Equal("09:05", dialog.kensa_time);
+			Assert.Equal("溶血あり", dialog.kensa_comment);
+			Assert.Equal("絶食", dialog.kensa_sp1_8[0]);
+			Assert.Equal(8, dialog.kensa_sp1_8.Length);
+			Assert.Equal("6才10ヶ月", dialog.kensa_age);
+		}
+	}
+}
