@@ -59,5 +59,47 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(8, dialog.kensa_sp1_8.Length);
 			Assert.Equal("6才10ヶ月", dialog.kensa_age);
 		}
+			// 検査の統合: two records are chosen and a third is refused (two at most); the merged values take the
+		// latest chosen record's value and the other's where it has none. The grids' colours and the writing of
+		// the merge read w.ac.
+		[Fact]
+		public void ExamMergeTakesTwoRecordsAndWritesThem()
+		{
+			System.Data.DataTable data = new System.Data.DataTable();
+			foreach (string column in new[] { "kensa_id", "kensa_date", "kensa_time", "ALT", "GLU" })
+			{
+				data.Columns.Add(column);
+			}
+			data.Rows.Add("11", "2027/02/01", "10:00", "40", "");
+			data.Rows.Add("12", "2027/02/01", "15:00", "", "98");
+			data.Rows.Add("13", "2027/02/03", "09:00", "55", "90");
+			System.Data.DataTable master = new System.Data.DataTable();
+			foreach (string column in new[] { "hoken_kbn", "ALT_max_male_dbl", "ALT_min_male_dbl", "GLU_max_male_dbl", "GLU_min_male_dbl" })
+			{
+				master.Columns.Add(column);
+			}
+			master.Rows.Add("1", "10", "100", "70", "140");
+			DialogKensaMerge dialog = new DialogKensaMerge(data, master, Pet("2020/04/10"));
+			bool refused = false;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				C1.Win.C1FlexGrid.C1FlexGrid records = dialog.c1fg_kn_datetime;
+				foreach (int row in new[] { 1, 2, 3 })
+				{
+					records.Select(row, 1);
+					Reflect.Call(records, "OnDoubleClick", EventArgs.Empty);
+				}
+				refused = dialog.pnl_info_maxcheck.Visible && !(bool)records[3, 0];
+				dialog.btn_new_date_today.PerformClick();
+				dialog.btn_merge.PerformClick();
+			}, out List<Form> seen);
+
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.True(refused);
+			Assert.Equal("40", dialog.mergedValues["ALT"]);
+			Assert.Equal("98", dialog.mergedValues["GLU"]);
+			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
+			Assert.False(dialog.mergeDone);
+		}
 	}
 }
