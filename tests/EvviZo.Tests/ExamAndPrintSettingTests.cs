@@ -101,5 +101,29 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.False(dialog.mergeDone);
 		}
+			// その他検査: adding with no exam chosen is refused; the X-ray with two films and the echo with their
+		// findings are written for the consult day, whose table and connection are in w.ac.
+		[Fact]
+		public void OtherExamWritesTheChosenExams()
+		{
+			DialogEkarteEtcExam_AddEdit dialog = new DialogEkarteEtcExam_AddEdit(7, -1, "2027/02/10");
+			bool findingsOpen = false;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.btn_add.PerformClick();
+				dialog.cbx_xray.Checked = true;
+				dialog.updown_xray.Value = 2;
+				dialog.tbx_xray.Text = "胸部2方向";
+				dialog.cbx_echo.Checked = true;
+				dialog.tbx_echo.Text = "腹部";
+				findingsOpen = dialog.tbx_xray.Enabled && dialog.tbx_echo.Enabled && !dialog.tbx_CT.Enabled;
+				dialog.btn_add.PerformClick();
+			}, out List<Form> seen);
+
+			Assert.Empty(stops);
+			Assert.True(findingsOpen);
+			Assert.Equal(new[] { "検査を選んでください。", Reflect.WacStop }, Messages(seen));
+			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
+		}
 	}
 }
