@@ -235,29 +235,32 @@ namespace EvviZo
 			//
 			this.cbx_job_title.Location = new System.Drawing.Point(390, 440);
 			this.cbx_job_title.Name = "cbx_job_title";
+			this.cbx_job_title.Text = "役職を印刷";
 			this.cbx_job_title.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title.TabIndex = 24;
 			this.cbx_job_title.UseVisualStyleBackColor = true;
 			//
 			// rbtn_attending
 			//
-			this.rbtn_attending.Location = new System.Drawing.Point(6, 18);
+			this.rbtn_attending.Location = new System.Drawing.Point(70, 18);
 			this.rbtn_attending.Name = "rbtn_attending";
-			this.rbtn_attending.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_attending.Text = "担当";
+			this.rbtn_attending.Size = new System.Drawing.Size(60, 20);
 			this.rbtn_attending.TabIndex = 25;
 			this.rbtn_attending.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director
 			//
-			this.rbtn_director.Location = new System.Drawing.Point(516, 440);
+			this.rbtn_director.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director.Name = "rbtn_director";
-			this.rbtn_director.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_director.Text = "院長";
+			this.rbtn_director.Size = new System.Drawing.Size(60, 20);
 			this.rbtn_director.TabIndex = 26;
 			this.rbtn_director.UseVisualStyleBackColor = true;
 			//
 			// cbbx_attending
 			//
-			this.cbbx_attending.Location = new System.Drawing.Point(130, 18);
+			this.cbbx_attending.Location = new System.Drawing.Point(136, 16);
 			this.cbbx_attending.Name = "cbbx_attending";
 			this.cbbx_attending.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_attending.TabIndex = 27;
@@ -294,6 +297,7 @@ namespace EvviZo
 			this.gbx_prt_setting.Controls.Add(this.btn_prt_setting);
 			this.gbx_msg.Controls.Add(this.lbl_msg_prtset_load);
 			this.gbx_prt_setting.Controls.Add(this.pnl_prt_setting);
+			this.gbx_attending.Controls.Add(this.rbtn_director);
 			this.gbx_attending.Controls.Add(this.rbtn_attending);
 			this.gbx_attending.Controls.Add(this.cbbx_attending);
 			//
@@ -306,7 +310,6 @@ namespace EvviZo
 			this.Controls.Add(this.gbx_kn_format);
 			this.Controls.Add(this.pnl_print_format);
 			this.Controls.Add(this.cbx_print_dupe);
-			this.Controls.Add(this.rbtn_director);
 			this.Controls.Add(this.cbx_job_title);
 			this.Controls.Add(this.gbx_attending);
 			this.Controls.Add(this.pnl_blood_graph_prtset);

@@ -58,25 +58,25 @@ namespace EvviZo
 			//
 			// rbtn_typical3
 			//
-			this.rbtn_typical3.Location = new System.Drawing.Point(612, 12);
+			this.rbtn_typical3.Location = new System.Drawing.Point(8, 72);
 			this.rbtn_typical3.Name = "rbtn_typical3";
-			this.rbtn_typical3.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_typical3.Size = new System.Drawing.Size(180, 20);
 			this.rbtn_typical3.TabIndex = 4;
 			this.rbtn_typical3.UseVisualStyleBackColor = true;
 			//
 			// rbtn_typical2
 			//
-			this.rbtn_typical2.Location = new System.Drawing.Point(12, 138);
+			this.rbtn_typical2.Location = new System.Drawing.Point(8, 46);
 			this.rbtn_typical2.Name = "rbtn_typical2";
-			this.rbtn_typical2.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_typical2.Size = new System.Drawing.Size(180, 20);
 			this.rbtn_typical2.TabIndex = 5;
 			this.rbtn_typical2.UseVisualStyleBackColor = true;
 			//
 			// rbtn_typical1
 			//
-			this.rbtn_typical1.Location = new System.Drawing.Point(138, 138);
+			this.rbtn_typical1.Location = new System.Drawing.Point(8, 20);
 			this.rbtn_typical1.Name = "rbtn_typical1";
-			this.rbtn_typical1.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_typical1.Size = new System.Drawing.Size(180, 20);
 			this.rbtn_typical1.TabIndex = 6;
 			this.rbtn_typical1.UseVisualStyleBackColor = true;
 			//
@@ -85,6 +85,9 @@ namespace EvviZo
 			this.Label1.Location = new System.Drawing.Point(264, 138);
 			this.Label1.Name = "Label1";
 			this.Label1.Size = new System.Drawing.Size(100, 20);
+			this.gbx_typical.Controls.Add(this.rbtn_typical1);
+			this.gbx_typical.Controls.Add(this.rbtn_typical2);
+			this.gbx_typical.Controls.Add(this.rbtn_typical3);
 			//
 			// FormPrintSettingKensa
 			//
@@ -92,9 +95,6 @@ namespace EvviZo
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(820, 170);
 			this.Controls.Add(this.Label1);
-			this.Controls.Add(this.rbtn_typical1);
-			this.Controls.Add(this.rbtn_typical2);
-			this.Controls.Add(this.rbtn_typical3);
 			this.Controls.Add(this.gbx_typical);
 			this.Controls.Add(this.pnl_kn_history);
 			this.Controls.Add(this.btn_next);
@@ -109,12 +109,31 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// 次へ: 選んだ印刷物を呼び出し元に返す (知らない名前なら空のまま、取り消しと同じ)
 		private void btn_next_Click(object sender, EventArgs e)
 		{
+			foreach (RadioButton typical in new RadioButton[] { rbtn_typical1, rbtn_typical2, rbtn_typical3 })
+			{
+				if (typical.Visible && typical.Checked)
+				{
+					typical_select = select_typical(typical.Text);
+				}
+			}
+			DialogResult = typical_select == "" ? DialogResult.Cancel : DialogResult.OK;
+			Close();
 		}
 
+		// 渡された印刷物の名前を選択肢に並べ (三つまで)、余った選択肢は隠す。先頭を選んでおく
 		private void Form_Load(object sender, EventArgs e)
 		{
+			RadioButton[] typicals = new RadioButton[] { rbtn_typical1, rbtn_typical2, rbtn_typical3 };
+			for (int n = 0; n < typicals.Length; n++)
+			{
+				bool given = print_typical != null && n < print_typical.Length;
+				typicals[n].Text = given ? print_typical[n] : "";
+				typicals[n].Visible = given;
+			}
+			rbtn_typical1.Checked = rbtn_typical1.Visible;
 		}
 	}
 }

@@ -61,29 +61,32 @@ namespace EvviZo
 			//
 			this.cbx_job_title.Location = new System.Drawing.Point(12, 138);
 			this.cbx_job_title.Name = "cbx_job_title";
+			this.cbx_job_title.Text = "役職を印刷";
 			this.cbx_job_title.Size = new System.Drawing.Size(120, 20);
 			this.cbx_job_title.TabIndex = 4;
 			this.cbx_job_title.UseVisualStyleBackColor = true;
 			//
 			// rbtn_attending
 			//
-			this.rbtn_attending.Location = new System.Drawing.Point(6, 18);
+			this.rbtn_attending.Location = new System.Drawing.Point(70, 18);
 			this.rbtn_attending.Name = "rbtn_attending";
-			this.rbtn_attending.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_attending.Text = "担当";
+			this.rbtn_attending.Size = new System.Drawing.Size(60, 20);
 			this.rbtn_attending.TabIndex = 5;
 			this.rbtn_attending.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director
 			//
-			this.rbtn_director.Location = new System.Drawing.Point(138, 138);
+			this.rbtn_director.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director.Name = "rbtn_director";
-			this.rbtn_director.Size = new System.Drawing.Size(120, 20);
+			this.rbtn_director.Text = "院長";
+			this.rbtn_director.Size = new System.Drawing.Size(60, 20);
 			this.rbtn_director.TabIndex = 6;
 			this.rbtn_director.UseVisualStyleBackColor = true;
 			//
 			// cbbx_attending
 			//
-			this.cbbx_attending.Location = new System.Drawing.Point(130, 18);
+			this.cbbx_attending.Location = new System.Drawing.Point(136, 16);
 			this.cbbx_attending.Name = "cbbx_attending";
 			this.cbbx_attending.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_attending.TabIndex = 7;
@@ -95,6 +98,7 @@ namespace EvviZo
 			this.cbx_print_dupe.Size = new System.Drawing.Size(120, 20);
 			this.cbx_print_dupe.TabIndex = 8;
 			this.cbx_print_dupe.UseVisualStyleBackColor = true;
+			this.gbx_attending.Controls.Add(this.rbtn_director);
 			this.gbx_attending.Controls.Add(this.rbtn_attending);
 			this.gbx_attending.Controls.Add(this.cbbx_attending);
 			//
@@ -104,7 +108,6 @@ namespace EvviZo
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(820, 170);
 			this.Controls.Add(this.cbx_print_dupe);
-			this.Controls.Add(this.rbtn_director);
 			this.Controls.Add(this.cbx_job_title);
 			this.Controls.Add(this.gbx_attending);
 			this.Controls.Add(this.btn_cancel);
@@ -120,16 +123,43 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// 次へ: 選んだ承認者を呼び出し元に返す
 		private void btn_next_Click(object sender, EventArgs e)
 		{
+			SetAttendingSelect();
+			DialogResult = DialogResult.OK;
+			Close();
 		}
 
+		// 役職を印刷するかどうかで、返す承認者を作り直す
 		private void cbx_job_title_CheckedChanged(object sender, EventArgs e)
 		{
+			SetAttendingSelect();
 		}
 
+		// 院長から選ぶ (一覧は院長、獣医師の順) ところから始める
 		private void FormPrintSettingKensaGraph_Load(object sender, EventArgs e)
 		{
+			rbtn_director.Checked = true;
+			if (cbbx_attending.Items.Count > 0)
+			{
+				cbbx_attending.SelectedIndex = 0;
+			}
+		}
+
+		/// <summary>
+		/// 承認者: 選んだ名前。役職を印刷するときは役職を前に付ける (院長の一覧の先頭は院長、その他は担当獣医師、
+		/// 担当から選んだときは主治医)。
+		/// </summary>
+		private void SetAttendingSelect()
+		{
+			string name = cbbx_attending.Text;
+			if (cbx_job_title.Checked && name != "")
+			{
+				string title = rbtn_attending.Checked ? attending_title[1] : attending_title[cbbx_attending.SelectedIndex == 0 ? 0 : 2];
+				name = title + " " + name;
+			}
+			attending_select = name;
 		}
 
 		// 院長: the list offers the director first, then the veterinarians.

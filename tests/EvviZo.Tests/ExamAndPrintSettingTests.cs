@@ -125,5 +125,51 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(new[] { "検査を選んでください。", Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
+			// 検査の印刷物: a printout the dialog doesn't know hands back nothing (as a cancel); the second
+		// printout offered hands back its code.
+		[Fact]
+		public void ExamPrintoutHandsBackTheChosenKind()
+		{
+			string[] offered = { ALL.typical_kensa_print_name, ALL.typical_gaichu_kensa_print_name, "集計表" };
+			string[] chosen = new string[2];
+			DialogResult[] results = new DialogResult[2];
+			for (int n = 0; n < 2; n++)
+			{
+				FormPrintSettingKensa dialog = new FormPrintSettingKensa(offered);
+				RadioButton pick = n == 0 ? dialog.rbtn_typical3 : dialog.rbtn_typical2;
+				List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+				{
+					pick.Checked = true;
+					dialog.btn_next.PerformClick();
+				}, out List<Form> seen);
+				Assert.Empty(stops);
+				chosen[n] = dialog.typical_select;
+				results[n] = dialog.DialogResult;
+			}
+
+			Assert.Equal(new[] { "", ALL.typical_gaichu_kensa_print }, chosen);
+			Assert.Equal(new[] { DialogResult.Cancel, DialogResult.OK }, results);
+		}
+
+		// 検査グラフの承認者: the title asked for with no name gives no bare title; a name typed with the title
+		// gives the title and the name. The director's list is read from the masters (w.ac) as it loads.
+		[Fact]
+		public void ExamGraphHandsBackTheApprover()
+		{
+			FormPrintSettingKensaGraph dialog = new FormPrintSettingKensaGraph();
+			string untitled = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.cbx_job_title.Checked = true;
+				untitled = dialog.attending_select;
+				dialog.cbbx_attending.Text = "山田";
+				dialog.btn_next.PerformClick();
+			}, out List<Form> seen);
+
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.Equal("", untitled);
+			Assert.Equal("担当獣医師 山田", dialog.attending_select);
+			Assert.Equal(DialogResult.OK, dialog.DialogResult);
+		}
 	}
 }
