@@ -272,36 +272,168 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// プレビューが出たら待ちの表示を消す
 		private void m_frmpreview_Shown(object sender, EventArgs e)
 		{
+			Timer1.Stop();
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
 		}
 
+		// 年齢を表示する
 		private void rbntpetNYBenchange(object sender, EventArgs e)
 		{
+			if (rbtn_pet_age.Checked)
+			{
+				SetAgeText(lbl_pet);
+			}
 		}
 
+		// 生年月日を表示する
 		private void rbtn_pet_birth_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_birth.Checked)
+			{
+				SetBirthdayText(lbl_pet);
+			}
 		}
 
+		/// <summary>
+		/// 印刷: 設定を保存し、カルテに尿検査 (種類 0)・便検査 (種類 1)、まとめるなら尿便検査の証明書を作って印刷させる。
+		/// </summary>
 		private void btn_print_Click(object sender, EventArgs e)
 		{
+			flagTesuPrint = true;
+			if (!FindCombinedExam())
+			{
+				return;
+			}
+			SavePrintSetting(print_setting_key);
+			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
+			if (rbtn_combine.Checked)
+			{
+				karte.nak(this);
+			}
+			else if (nyo_ben_select == 0)
+			{
+				karte.wq(this);
+			}
+			else
+			{
+				karte.a(this);
+			}
+			DialogResult = DialogResult.OK;
+			Close();
 		}
 
+		// プリンタを選び直し、その用紙・向き・トレイ・カラーを保存する
 		private void btn_prt_setting_Click(object sender, EventArgs e)
 		{
+			using (PrintDialog dialog = new PrintDialog())
+			{
+				if (printername_new != "")
+				{
+					dialog.PrinterSettings.PrinterName = printername_new;
+				}
+				if (dialog.ShowDialog(this) != DialogResult.OK)
+				{
+					return;
+				}
+				PageSettings page = dialog.PrinterSettings.DefaultPageSettings;
+				printername_new = dialog.PrinterSettings.PrinterName;
+				name_papersize = page.PaperSize.PaperName;
+				shouhin_max_x = page.PaperSize.Width;
+				shouhin_max_y = page.PaperSize.Height;
+				string_idx = page.Landscape ? (string)global::g.kk.abpn() : (string)global::g.kk.agun();
+				string_source = page.Color ? (string)global::g.kk.abpn() : (string)global::g.kk.agun();
+				m_pp_kbn = page.PaperSource.SourceName;
+			}
+			ShowPrintSetting();
+			SavePrintSetting(print_setting_key);
 		}
 
+		// 待ちの表示: 基の文字に点を 1〜3 個付けて繰り返す
 		private void Timer1_Tick(object sender, EventArgs e)
 		{
+			if (m_dotCount > 1)
+			{
+				lbl_msg.Visible = true;
+			}
+			if (m_dotCount >= 4)
+			{
+				m_dotCount = 1;
+			}
+			string text = (string)global::g.kk.agum();
+			for (int i = 0; i < m_dotCount; i++)
+			{
+				text += (string)global::g.kk.aavz();
+			}
+			m_dotCount++;
+			lbl_msg.Text = text;
+			lbl_msg.Update();
 		}
 
+		// 生年月日の表示、一枚ずつの印刷から始め、保存済みのプリンタ設定を読む
 		private void DialogPrintSettingCertiNyoBen_Load(object sender, EventArgs e)
 		{
+			lbl_msg.Visible = false;
+			rbtn_pet_birth.Checked = true;
+			SetBirthdayText(lbl_pet);
+			rbtn_one.Checked = true;
+			lbl_msg_nybk.Text = "";
+			LoadPrintSetting();
 		}
 
 		private void DialogPrintSettingCertiNyoBen_Shown(object sender, EventArgs e)
 		{
+			btn_print.Focus();
+		}
+
+		// 待ちの表示の点の数
+		private int m_dotCount;
+
+		// 保存済みのプリンタ設定 (SavePrintSetting が書いたもの)。無ければ既定のプリンタ
+		private void LoadPrintSetting()
+		{
+			printername_new = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			name_papersize = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_PAPERNAME, name_papersize);
+			string_idx = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_LANDSCAPE, string_idx);
+			m_pp_kbn = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_SOURCENAME, m_pp_kbn);
+			string_source = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_COLOR, string_source);
+			ShowPrintSetting();
+		}
+
+		private void ShowPrintSetting()
+		{
+			lbl_prt_name.Text = printername_new;
+			lbl_paper_name.Text = name_papersize;
+			lbl_land.Text = Operators.CompareString(string_idx, (string)global::g.kk.abpn(), false) == 0 ? (string)global::g.kk.agup() : (string)global::g.kk.aguo();
+		}
+
+		/// <summary>
+		/// 尿便をまとめるときは、同じ診察のもう一方の検査を探す。無ければ知らせて印刷しない。
+		/// </summary>
+		private bool FindCombinedExam()
+		{
+			if (!rbtn_combine.Checked)
+			{
+				return true;
+			}
+			if (nyo_ben_select == 0)
+			{
+				id_index_nyo_ben_yosi = GetBenExamIdFromNyo(id_index_nyo_ben);
+			}
+			else
+			{
+				id_index_nyo_ben = GetNyoExamIdFromBen(id_index_nyo_ben_yosi);
+			}
+			if (id_index_nyo_ben == -1 || id_index_nyo_ben_yosi == -1)
+			{
+				lbl_msg_nybk.Text = nyo_ben_select == 0 ? "同じ診察の便検査がありません。" : "同じ診察の尿検査がありません。";
+				MessageBox.Show(lbl_msg_nybk.Text, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return false;
+			}
+			return true;
 		}
 
 		// The urine exam to print (nyo_ben_type 0).
@@ -327,19 +459,47 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// The karte builds the certificate of the urine exam (type 0) or the stool exam (type 1)
-		/// from this dialog's settings.
+		/// プレビュー: カルテが作る尿検査 (種類 0)・便検査 (種類 1)、まとめるなら尿便検査 (MakeExamDataReport) の証明書を
+		/// この画面の設定で見せる。帳票のファイルが無ければ知らせる。
 		/// </summary>
 		private void ShowPreview()
 		{
-			if (id_index_nyo_ben != -1)
+			if (!FindCombinedExam())
 			{
-				global::a.ab.Forms.MDIParentStart.childFormConsultHistory.wq(this);
+				return;
+			}
+			string path = System.IO.Path.GetFullPath(GlobalDefine.PATH_RESOURCE_DIR + (string)global::g.kk.aoie());
+			if (!System.IO.File.Exists(path))
+			{
+				MessageBox.Show((string)global::g.kk.aemc() + path + (string)global::g.kk.aemd(), (string)global::g.kk.aeme(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			Cursor = Cursors.WaitCursor;
+			m_dotCount = 0;
+			Timer1.Start();
+			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
+			C1Report report;
+			if (rbtn_combine.Checked)
+			{
+				report = karte.MakeExamDataReport(path, this);
+			}
+			else if (nyo_ben_select == 0)
+			{
+				report = karte.wq(path, this);
 			}
 			else
 			{
-				global::a.ab.Forms.MDIParentStart.childFormConsultHistory.a(this);
+				report = karte.a(path, this);
 			}
+			if (report != null)
+			{
+				m_frmpreview = new FormPrintPreview(new List<C1Report> { report });
+				m_frmpreview.ShowDialog(this);
+				m_frmpreview = null;
+			}
+			Timer1.Stop();
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
 		}
 	}
 }

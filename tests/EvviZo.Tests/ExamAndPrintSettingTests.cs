@@ -171,5 +171,33 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("担当獣医師 山田", dialog.attending_select);
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
 		}
+			// 尿検査の証明書: the pet's age is shown, and the urine and stool exams are put together; the combined
+		// preview first looks for the same consult's stool exam and the print first saves the settings, both
+		// in w.ac, as the saved settings read as it loads.
+		[Fact]
+		public void UrineCertificateShowsTheAgeAndStopsAtItsSettings()
+		{
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			Reflect.Set(Reflect.Get(karte, "mta"), "F", "2020/04/10");
+			DialogPrintSettingCertiNyoBen dialog = new DialogPrintSettingCertiNyoBen(0, 31);
+			string age = null;
+			Exception preview = null, print = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.rbtn_pet_age.Checked = true;
+				age = dialog.lbl_pet.Text;
+				dialog.rbtn_combine.Checked = true;
+				preview = Record.Exception(() => dialog.btn_preview.PerformClick());
+				dialog.rbtn_one.Checked = true;
+				print = Record.Exception(() => dialog.btn_print.PerformClick());
+			}, out List<Form> seen);
+
+			string[] years = global::w.e.GetAgeAndMonth(new DateTime(2020, 4, 10));
+			Assert.Equal(years[0] + years[1], age);
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.IsType<TypeInitializationException>(preview);
+			Assert.IsType<TypeInitializationException>(print);
+			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
+		}
 	}
 }
