@@ -180,6 +180,7 @@ namespace EvviZo
 			//
 			this.rbtn_typical3.Location = new System.Drawing.Point(536, 188);
 			this.rbtn_typical3.Name = "rbtn_typical3";
+			this.rbtn_typical3.Tag = "3";
 			this.rbtn_typical3.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_typical3.TabIndex = 16;
 			this.rbtn_typical3.UseVisualStyleBackColor = true;
@@ -188,6 +189,7 @@ namespace EvviZo
 			//
 			this.rbtn_typical2.Location = new System.Drawing.Point(662, 188);
 			this.rbtn_typical2.Name = "rbtn_typical2";
+			this.rbtn_typical2.Tag = "2";
 			this.rbtn_typical2.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_typical2.TabIndex = 17;
 			this.rbtn_typical2.UseVisualStyleBackColor = true;
@@ -196,6 +198,7 @@ namespace EvviZo
 			//
 			this.rbtn_typical1.Location = new System.Drawing.Point(12, 314);
 			this.rbtn_typical1.Name = "rbtn_typical1";
+			this.rbtn_typical1.Tag = "1";
 			this.rbtn_typical1.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_typical1.TabIndex = 18;
 			this.rbtn_typical1.UseVisualStyleBackColor = true;
@@ -208,9 +211,9 @@ namespace EvviZo
 			//
 			// pnl_prt_setting
 			//
-			this.pnl_prt_setting.Location = new System.Drawing.Point(98, 18);
+			this.pnl_prt_setting.Location = new System.Drawing.Point(12, 540);
 			this.pnl_prt_setting.Name = "pnl_prt_setting";
-			this.pnl_prt_setting.Size = new System.Drawing.Size(372, 47);
+			this.pnl_prt_setting.Size = new System.Drawing.Size(390, 76);
 			//
 			// Label1
 			//
@@ -296,7 +299,6 @@ namespace EvviZo
 			this.pnl_prt_setting.Controls.Add(this.gbx_prt_setting);
 			this.gbx_prt_setting.Controls.Add(this.btn_prt_setting);
 			this.gbx_msg.Controls.Add(this.lbl_msg_prtset_load);
-			this.gbx_prt_setting.Controls.Add(this.pnl_prt_setting);
 			this.gbx_attending.Controls.Add(this.rbtn_director);
 			this.gbx_attending.Controls.Add(this.rbtn_attending);
 			this.gbx_attending.Controls.Add(this.cbbx_attending);
@@ -306,6 +308,7 @@ namespace EvviZo
 			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(820, 625);
+			this.Controls.Add(this.pnl_prt_setting);
 			this.Controls.Add(this.cbbx_kensa_format);
 			this.Controls.Add(this.gbx_kn_format);
 			this.Controls.Add(this.pnl_print_format);
@@ -348,18 +351,53 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// 印刷: 設定を保存し、カルテにこの設定で印刷させる
 		private void btn_print_Click(object sender, EventArgs e)
 		{
 			SavePrintSetting(s_regKey);
+			m_isPreview = false;
+			PrintByKarte();
 			DialogResult = DialogResult.OK;
 		}
 
+		// プレビュー: カルテがこの設定で作る帳票を、この画面のプレビュー (ShowPreview) で見せる
 		private void btn_preview_Click(object sender, EventArgs e)
 		{
+			m_isPreview = true;
+			try
+			{
+				PrintByKarte();
+			}
+			finally
+			{
+				m_isPreview = false;
+			}
 		}
 
+		// プリンタを選び直し、その用紙・向き・トレイ・カラーを保存する
 		private void btn_prt_setting_Click(object sender, EventArgs e)
 		{
+			using (PrintDialog dialog = new PrintDialog())
+			{
+				if (m_printerName != "")
+				{
+					dialog.PrinterSettings.PrinterName = m_printerName;
+				}
+				if (dialog.ShowDialog(this) != DialogResult.OK)
+				{
+					return;
+				}
+				PageSettings page = dialog.PrinterSettings.DefaultPageSettings;
+				m_printerName = dialog.PrinterSettings.PrinterName;
+				m_paperName = page.PaperSize.PaperName;
+				m_landscape = page.Landscape ? (string)global::g.kk.abpn() : (string)global::g.kk.agun();
+				m_color = page.Color ? (string)global::g.kk.abpn() : (string)global::g.kk.agun();
+				m_sourceName = page.PaperSource.SourceName;
+			}
+			lbl_prt_name.Text = m_printerName;
+			lbl_paper_name.Text = m_paperName;
+			lbl_land.Text = Operators.CompareString(m_landscape, (string)global::g.kk.abpn(), false) == 0 ? (string)global::g.kk.agup() : (string)global::g.kk.aguo();
+			SavePrintSetting(s_regKey);
 		}
 
 		private void cbx_job_title_CheckedChanged(object sender, EventArgs e)
@@ -367,12 +405,80 @@ namespace EvviZo
 			SetAttendingItems(cbbx_attending, rbtn_attending.Checked);
 		}
 
+		// 待ちの表示: 基の文字に点を 1〜3 個付けて繰り返す
 		private void Timer1_Tick(object sender, EventArgs e)
 		{
+			if (m_dotCount > 1)
+			{
+				lbl_msg.Visible = true;
+			}
+			if (m_dotCount >= 4)
+			{
+				m_dotCount = 1;
+			}
+			string text = (string)global::g.kk.agum();
+			for (int i = 0; i < m_dotCount; i++)
+			{
+				text += (string)global::g.kk.aavz();
+			}
+			m_dotCount++;
+			lbl_msg.Text = text;
+			lbl_msg.Update();
 		}
 
+		// プレビューが出たら待ちの表示を消す
 		private void m_frmpreview_Shown(object sender, EventArgs e)
 		{
+			Timer1.Stop();
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
+		}
+
+		// 待ちの表示の点の数
+		private int m_dotCount;
+
+		/// <summary>
+		/// Set while the preview button has the karte build the report: the karte then hands the report to
+		/// ShowPreview instead of printing it.
+		/// </summary>
+		internal bool m_isPreview;
+
+		/// <summary>
+		/// カルテに帳票を作らせる: 一件 (One) は a、履歴 (Histoty) は wq、グラフと一覧 (Graph, CSV、血液一覧から開いたとき)
+		/// は対象と印刷の形を渡す a。
+		/// </summary>
+		private void PrintByKarte()
+		{
+			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
+			if (!m_isBloodList && m_printMode == PrintMode.One)
+			{
+				karte.a(this);
+			}
+			else if (!m_isBloodList && m_printMode == PrintMode.Histoty)
+			{
+				karte.wq(this);
+			}
+			else
+			{
+				int target = m_isBloodList ? m_selPetId : Conversions.ToInteger(Conversion.Val(m_targetId));
+				karte.a(this, target, (int)m_printMode);
+			}
+		}
+
+		/// <summary>
+		/// カルテが作った帳票をプレビューで見せる (待ちの表示はプレビューが出るまで)。
+		/// </summary>
+		internal void ShowPreview(C1Report report)
+		{
+			Cursor = Cursors.WaitCursor;
+			m_dotCount = 0;
+			Timer1.Start();
+			m_frmpreview = new FormPrintPreview(new List<C1Report> { report });
+			m_frmpreview.ShowDialog(this);
+			m_frmpreview = null;
+			Timer1.Stop();
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
 		}
 
 		private void DialogPrintSettingBloodCerti_Load(object sender, EventArgs e)
@@ -387,8 +493,19 @@ namespace EvviZo
 			{
 				cbbx_attending.SelectedIndex = 0;
 			}
+			LoadPrintSetting();
 			lbl_prt_name.Text = m_printerName;
 			lbl_paper_name.Text = m_paperName;
+		}
+
+		// 保存済みのプリンタ設定 (SavePrintSetting が書いたもの)。無ければ既定のプリンタ
+		private void LoadPrintSetting()
+		{
+			m_printerName = global::w.e.x(s_regKey, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			m_paperName = global::w.e.x(s_regKey, global::w.ac.REG_NAME_PAPERNAME, m_paperName);
+			m_landscape = global::w.e.x(s_regKey, global::w.ac.REG_NAME_LANDSCAPE, m_landscape);
+			m_sourceName = global::w.e.x(s_regKey, global::w.ac.REG_NAME_SOURCENAME, m_sourceName);
+			m_color = global::w.e.x(s_regKey, global::w.ac.REG_NAME_COLOR, m_color);
 		}
 
 		private void DialogPrintSettingBloodCerti_Shown(object sender, EventArgs e)

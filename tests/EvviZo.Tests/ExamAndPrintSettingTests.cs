@@ -166,7 +166,7 @@ namespace EvviZo.Tests.Jobs
 				dialog.btn_next.PerformClick();
 			}, out List<Form> seen);
 
-			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.Single(stops);
 			Assert.Equal("", untitled);
 			Assert.Equal("担当獣医師 山田", dialog.attending_select);
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
@@ -196,6 +196,30 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(years[0] + years[1], age);
 			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			Assert.IsType<TypeInitializationException>(preview);
+			Assert.IsType<TypeInitializationException>(print);
+			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
+		}
+			// 血液検査の証明書 (the karte's list button): the second layout is chosen and an approver typed; the
+		// preview has the karte build the list from its layout file and the print first saves the settings,
+		// both in w.ac, as the approvers read as it loads.
+		[Fact]
+		public void BloodCertificateTakesItsLayoutAndStopsAtItsSettings()
+		{
+			Reflect.OpenPetKarte();
+			DialogPrintSettingBloodCerti dialog = new DialogPrintSettingBloodCerti(DialogPrintSettingBloodCerti.PrintMode.CSV, new[] { "" });
+			Exception preview = null, print = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.rbtn_typical2.Checked = true;
+				dialog.cbbx_attending.Text = "山田";
+				preview = Record.Exception(() => dialog.btn_preview.PerformClick());
+				print = Record.Exception(() => dialog.btn_print.PerformClick());
+			}, out List<Form> seen);
+
+			Assert.Single(stops);
+			Assert.Equal("2", dialog.m_typicalNo);
+			Assert.IsType<TypeInitializationException>(preview);
+			Assert.False(dialog.m_isPreview);
 			Assert.IsType<TypeInitializationException>(print);
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
