@@ -47,6 +47,7 @@ namespace EvviZo
 			// cbbx_format
 			//
 			this.cbbx_format.Location = new System.Drawing.Point(12, 12);
+			this.cbbx_format.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
 			this.cbbx_format.Name = "cbbx_format";
 			this.cbbx_format.Size = new System.Drawing.Size(160, 23);
 			this.cbbx_format.TabIndex = 0;
@@ -218,28 +219,99 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// プリンタを選び直し、その用紙・向き・トレイ・カラーを選んだ様式の設定として保存する
 		private void btn_prt_setting_Click(object sender, EventArgs e)
 		{
+			using (PrintDialog dialog = new PrintDialog())
+			{
+				if (prt_printername != "")
+				{
+					dialog.PrinterSettings.PrinterName = prt_printername;
+				}
+				if (dialog.ShowDialog(this) != DialogResult.OK)
+				{
+					return;
+				}
+				PageSettings page = dialog.PrinterSettings.DefaultPageSettings;
+				prt_printername = dialog.PrinterSettings.PrinterName;
+				prt_papername = page.PaperSize.PaperName;
+				prt_landscape = page.Landscape ? (string)global::g.kk.abpn() : (string)global::g.kk.agun();
+				prt_color = page.Color ? (string)global::g.kk.abpn() : (string)global::g.kk.agun();
+				prt_sourcename = page.PaperSource.SourceName;
+			}
+			ShowPrinterParam();
+			SaveRegPrinterParam(cbbx_format.Text);
 		}
 
+		// 待ちの表示: 基の文字に点を 1〜3 個付けて繰り返す
 		private void Timer1_Tick(object sender, EventArgs e)
 		{
+			if (dot_count > 1)
+			{
+				lbl_msg.Visible = true;
+			}
+			if (dot_count >= 4)
+			{
+				dot_count = 1;
+			}
+			string text = (string)global::g.kk.agum();
+			for (int i = 0; i < dot_count; i++)
+			{
+				text += (string)global::g.kk.aavz();
+			}
+			dot_count++;
+			lbl_msg.Text = text;
+			lbl_msg.Update();
 		}
 
+		// 様式 (A4 縦、B5 縦) を並べ、先頭の様式の保存済みのプリンタ設定を読む
 		private void DialogPrintSettingKarte_Load(object sender, EventArgs e)
 		{
+			lbl_msg.Visible = false;
+			cbbx_format.Items.Clear();
+			cbbx_format.Items.AddRange(new object[] { global::w.ac.A4PORT, global::w.ac.B5PORT });
+			cbbx_format.SelectedIndex = 0;
 		}
 
 		private void DialogPrintSettingKarte_Shown(object sender, EventArgs e)
 		{
+			btn_dummy.Focus();
 		}
 
+		// プレビューが出たら待ちの表示を消す
 		private void m_frmpreview_Shown(object sender, EventArgs e)
 		{
+			Timer1.Stop();
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
 		}
 
+		// 様式を選んだらその様式の保存済みのプリンタ設定 (SaveRegPrinterParam が書いたもの) を読む。無ければ既定のプリンタ
 		private void cbbx_format_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			string key = cbbx_format.Text;
+			prt_printername = global::w.e.x(key, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			prt_papername = global::w.e.x(key, global::w.ac.REG_NAME_PAPERNAME, prt_papername);
+			string[] margin = Strings.Split(global::w.e.x(key, global::w.ac.wO, ""), (string)global::g.kk.zae(), -1, CompareMethod.Binary);
+			if (margin.Length >= 2 && Versioned.IsNumeric(margin[0]) && Versioned.IsNumeric(margin[1]))
+			{
+				prt_X = Conversions.ToInteger(margin[0]);
+				prt_Y = Conversions.ToInteger(margin[1]);
+			}
+			prt_landscape = global::w.e.x(key, global::w.ac.REG_NAME_LANDSCAPE, prt_landscape);
+			prt_sourcename = global::w.e.x(key, global::w.ac.REG_NAME_SOURCENAME, prt_sourcename);
+			prt_color = global::w.e.x(key, global::w.ac.REG_NAME_COLOR, prt_color);
+			ShowPrinterParam();
+		}
+
+		// 待ちの表示の点の数
+		private int dot_count;
+
+		private void ShowPrinterParam()
+		{
+			lbl_prt_name.Text = prt_printername;
+			lbl_paper_name.Text = prt_papername;
+			lbl_land.Text = Operators.CompareString(prt_landscape, (string)global::g.kk.abpn(), false) == 0 ? (string)global::g.kk.agup() : (string)global::g.kk.aguo();
 		}
 
 		/// <summary>

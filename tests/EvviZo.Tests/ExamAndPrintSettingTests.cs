@@ -223,5 +223,25 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(print);
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
+			// カルテの印刷設定: a printer choice left unanswered keeps the printer shown; Next hands the print to
+		// its opener. The formats' names are read from w.ac as it loads.
+		[Fact]
+		public void KartePrintSettingKeepsThePrinterAndHandsBackThePrint()
+		{
+			DialogPrintSettingKarte dialog = new DialogPrintSettingKarte(new global::w.a(), Pet("2020/04/10"));
+			string before = null, after = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				before = dialog.lbl_prt_name.Text;
+				dialog.btn_prt_setting.PerformClick();
+				after = dialog.lbl_prt_name.Text;
+				dialog.btn_next.PerformClick();
+			}, out List<Form> seen);
+
+			Assert.Single(stops);
+			Assert.Contains(seen, f => f.GetType().FullName == "System.Windows.Forms.CommonDialog+DialogForm");
+			Assert.Equal(before, after);
+			Assert.Equal(DialogResult.OK, dialog.DialogResult);
+		}
 	}
 }
