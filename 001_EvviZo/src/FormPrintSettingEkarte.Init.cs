@@ -321,40 +321,179 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
+		// 印刷: 設定を保存し、選んだ用紙の余白で印刷する (控えも印刷するなら二部)
 		private void ei(object sender, EventArgs e)
 		{
+			SaveRegistryValues(i());
+			PrintDocument document = MakeKarteDocument();
+			document.PrinterSettings.PrinterName = m_printer_name;
+			document.DefaultPageSettings.Landscape = Operators.CompareString(m_landscape, (string)g.kk.abpn(), false) == 0;
+			// 用紙の幅 (twips) いっぱいを中央に、上下 10 mm
+			double width = document.DefaultPageSettings.PaperSize.Width * 0.254d * 56.7d;
+			document.DefaultPageSettings.Margins = GetPrintMargins(i(), document, width, 10d, 10d);
+			document.PrinterSettings.Copies = (short)(cbx_print_dupe.Checked ? 2 : 1);
+			document.Print();
+			DialogResult = System.Windows.Forms.DialogResult.OK;
+			Close();
 		}
 
+		// プレビューが出たら待ちの表示を消す
 		private void em(object sender, EventArgs e)
 		{
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
 		}
 
+		// プレビュー: 選んだプリンタと向きで、印刷する内容を見せる
 		private void eu(object sender, EventArgs e)
 		{
+			PrintDocument document = MakeKarteDocument();
+			document.PrinterSettings.PrinterName = m_printer_name;
+			document.DefaultPageSettings.Landscape = Operators.CompareString(m_landscape, (string)g.kk.abpn(), false) == 0;
+			Cursor = Cursors.WaitCursor;
+			m_frmpreview = new FormPrintPreview(document);
+			m_frmpreview.ShowDialog(this);
+			m_frmpreview = null;
+			Cursor = Cursors.Default;
 		}
 
+		// プリンタを選び直し、その用紙・向き・トレイ・カラーを選んだ用紙の種類の設定として保存する
 		private void el(object sender, EventArgs e)
 		{
+			using (PrintDialog dialog = new PrintDialog())
+			{
+				if (m_printer_name != "")
+				{
+					dialog.PrinterSettings.PrinterName = m_printer_name;
+				}
+				if (dialog.ShowDialog(this) != System.Windows.Forms.DialogResult.OK)
+				{
+					return;
+				}
+				PageSettings page = dialog.PrinterSettings.DefaultPageSettings;
+				m_printer_name = dialog.PrinterSettings.PrinterName;
+				m_paper_name = page.PaperSize.PaperName;
+				m_paper_size_x = page.PaperSize.Width;
+				m_paper_size_y = page.PaperSize.Height;
+				m_landscape = page.Landscape ? (string)g.kk.abpn() : (string)g.kk.agun();
+				m_color = page.Color ? (string)g.kk.abpn() : (string)g.kk.agun();
+				m_source_name = page.PaperSource.SourceName;
+			}
+			ShowPrintSetting();
+			SaveRegistryValues(i());
 		}
 
+		// コメントを印刷するときだけ、コメントとその見出しを入力できる
 		private void Nl(object sender, EventArgs e)
 		{
+			tbx_comment.Enabled = cbx_print_comment.Checked;
+			cbbx_comment_title.Enabled = cbx_print_comment.Checked;
 		}
 
+		// 用紙の種類を選んだら、その保存済みのプリンタ設定を読む。無ければ既定のプリンタ
 		private void Nu(object sender, EventArgs e)
 		{
+			string target = i();
+			m_printer_name = ReadRegistryValues(target, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			m_paper_name = ReadRegistryValues(target, global::w.ac.REG_NAME_PAPERNAME, m_paper_name);
+			string[] size = Strings.Split(ReadRegistryValues(target, global::w.ac.wO, ""), (string)g.kk.zae(), -1, CompareMethod.Binary);
+			if (size.Length >= 2 && Versioned.IsNumeric(size[0]) && Versioned.IsNumeric(size[1]))
+			{
+				m_paper_size_x = Conversions.ToInteger(size[0]);
+				m_paper_size_y = Conversions.ToInteger(size[1]);
+			}
+			m_landscape = ReadRegistryValues(target, global::w.ac.REG_NAME_LANDSCAPE, m_landscape);
+			m_source_name = ReadRegistryValues(target, global::w.ac.REG_NAME_SOURCENAME, m_source_name);
+			m_color = ReadRegistryValues(target, global::w.ac.REG_NAME_COLOR, m_color);
+			ShowPrintSetting();
 		}
 
+		// 処方の注意を印刷するときだけ、その文を入力できる
 		private void Nm(object sender, EventArgs e)
 		{
+			tbx_print_ps_caution.Enabled = cbx_print_ps_caution.Checked;
 		}
 
+		// コメントと処方の注意は印刷しないところから。見出しは院長と獣医師、用紙の種類は先頭を選ぶ
 		private void N4(object sender, EventArgs e)
 		{
+			lbl_msg.Visible = false;
+			Nl(sender, e);
+			Nm(sender, e);
+			cbbx_comment_title.Items.Clear();
+			cbbx_comment_title.Items.Add(global::w.ag.GetDirector());
+			cbbx_comment_title.Items.AddRange(global::w.ag.GetVeterinarys());
+			cbbx_sheettype.Items.Clear();
+			cbbx_sheettype.Items.AddRange(new object[] { global::w.ac.oj, m_sheet_target2, m_sheet_target3 });
+			cbbx_sheettype.SelectedIndex = 0;
 		}
 
 		private void Ni(object sender, EventArgs e)
 		{
+			btn_print.Focus();
+		}
+
+		private void ShowPrintSetting()
+		{
+			lbl_prt_name.Text = m_printer_name;
+			lbl_paper_name.Text = m_paper_name;
+			lbl_land.Text = Operators.CompareString(m_landscape, (string)g.kk.abpn(), false) == 0 ? (string)g.kk.agup() : (string)g.kk.aguo();
+		}
+
+		/// <summary>
+		/// 印刷する行: 選んだカルテの行ごとにその値、コメントを印刷するなら見出しとコメント、処方の注意を印刷するならその文。
+		/// </summary>
+		internal List<string> KarteLines()
+		{
+			List<string> lines = new List<string>();
+			foreach (DataRow row in m_sel_rows ?? new DataRow[0])
+			{
+				List<string> values = new List<string>();
+				foreach (object value in row.ItemArray)
+				{
+					string text = value is byte[] || Information.IsDBNull(value) ? "" : Conversions.ToString(value);
+					if (text != "")
+					{
+						values.Add(text);
+					}
+				}
+				lines.Add(string.Join("  ", values.ToArray()));
+			}
+			if (cbx_print_comment.Checked)
+			{
+				lines.Add(cbbx_comment_title.Text);
+				lines.AddRange(tbx_comment.Lines);
+			}
+			if (cbx_print_ps_caution.Checked)
+			{
+				lines.AddRange(tbx_print_ps_caution.Lines);
+			}
+			return lines;
+		}
+
+		// 印刷する行を用紙の余白の内側に上から並べる文書 (入りきらなければ次のページ)
+		private PrintDocument MakeKarteDocument()
+		{
+			List<string> lines = KarteLines();
+			int next = 0;
+			PrintDocument document = new PrintDocument();
+			document.BeginPrint += (s, ev) => next = 0;
+			document.PrintPage += (s, ev) =>
+			{
+				using (Font font = new Font(Font.FontFamily, 10f))
+				{
+					float y = ev.MarginBounds.Top;
+					float height = font.GetHeight(ev.Graphics);
+					while (next < lines.Count && y + height <= ev.MarginBounds.Bottom)
+					{
+						ev.Graphics.DrawString(lines[next], font, Brushes.Black, ev.MarginBounds.Left, y);
+						y += height;
+						next++;
+					}
+				}
+				ev.HasMorePages = next < lines.Count;
+			};
+			return document;
 		}
 
 		// Builds the controls (the constructor's call).

@@ -243,5 +243,37 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(before, after);
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
 		}
+			// 電子カルテの印刷 (as the karte's print setting opens it): the comment is printed with its title, and a
+		// caution typed and then unchecked is left out; the preview shows the page, the print first saves the
+		// settings in w.ac. The titles are read from the masters as it loads.
+		[Fact]
+		public void EkartePrintShowsTheCheckedTextsAndStopsAtItsSettings()
+		{
+			System.Data.DataTable consults = new System.Data.DataTable();
+			consults.Columns.Add("day");
+			consults.Columns.Add("diagnosis");
+			System.Data.DataRow[] rows = { consults.Rows.Add("2027/02/10", "外耳炎") };
+			FormPrintSettingEkarte dialog = new FormPrintSettingEkarte(new global::w.a(), Pet("2020/04/10"), rows, "", "");
+			Exception print = null;
+			List<string> lines = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.cbx_print_comment.Checked = true;
+				dialog.cbbx_comment_title.Text = "院長";
+				dialog.tbx_comment.Text = "次回は2週間後";
+				dialog.cbx_print_ps_caution.Checked = true;
+				dialog.tbx_print_ps_caution.Text = "食後に投与";
+				dialog.cbx_print_ps_caution.Checked = false;
+				lines = dialog.KarteLines();
+				dialog.btn_preview.PerformClick();
+				print = Record.Exception(() => dialog.btn_print.PerformClick());
+			}, out List<Form> seen);
+
+			Assert.Single(stops);
+			Assert.Equal(new[] { "2027/02/10  外耳炎", "院長", "次回は2週間後" }, lines);
+			Assert.False(dialog.tbx_print_ps_caution.Enabled);
+			Assert.Contains(seen, f => f is FormPrintPreview);
+			Assert.IsType<TypeInitializationException>(print);
+		}
 	}
 }
