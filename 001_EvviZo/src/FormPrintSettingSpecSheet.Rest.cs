@@ -81,6 +81,7 @@ namespace EvviZo
 			internal string SheetType = "";
 			internal bool PrintComment;
 			internal string Comment = "";
+			internal string CommentTitle = "";
 			internal bool PrintNextDate;
 			internal string NextDate = "";
 			internal string NextTime = "";
@@ -160,8 +161,10 @@ namespace EvviZo
 			}
 		}
 
+		// コメントの見出し (医院名・獣医師・スタッフ) を選んだら、印刷の内容に入れる
 		private void cbbx_comment_title_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			m_printData.CommentTitle = cbbx_comment_title.Text;
 		}
 
 		private void cbx_print_nextdate_CheckedChanged(object sender, EventArgs e)
@@ -261,13 +264,14 @@ namespace EvviZo
 
 		private void StorePrintData()
 		{
-			m_printData.SheetType = SelectedSheetType;
 			m_printData.PrintComment = cbx_print_comment.Checked;
 			m_printData.Comment = tbx_comment.Text;
+			m_printData.CommentTitle = cbbx_comment_title.Text;
 			m_printData.PrintNextDate = cbx_print_nextdate.Checked;
 			m_printData.NextDate = rbtn_nextdate_input.Checked ? tbx_nextdate.Text : lbl_nextdate.Text;
 			m_printData.NextTime = rbtn_nextdate_input.Checked ? c1tbx_time.Text : lbl_next_time.Text;
 			m_printData.NextReason = rbtn_nextdate_input.Checked ? cbbx_nextdate_reason.Text : lbl_nextdate_reason.Text;
+			m_printData.SheetType = SelectedSheetType;
 		}
 
 		private void btn_print_Click(object sender, EventArgs e)

@@ -275,5 +275,34 @@ namespace EvviZo.Tests.Jobs
 			Assert.Contains(seen, f => f is FormPrintPreview);
 			Assert.IsType<TypeInitializationException>(print);
 		}
+			// 明細書の印刷設定 (the account screen's spec sheet button): the comment's title and the comment go into
+		// the print, a next visit time that reads as no time is cleared; printing takes the sheet type and saves
+		// its printer setting, whose names are in w.ac, as the sheet types read as it loads.
+		[Fact]
+		public void SpecSheetTakesTheCommentAndClearsAWrongTime()
+		{
+			FormPrintSettingSpecSheet dialog = new FormPrintSettingSpecSheet(new FormPrintSettingSpecSheet.KarteButton(), null, false, "", "");
+			string title = null, time = null;
+			Exception print = null;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.cbbx_comment_title.Items.AddRange(new object[] { "みなと動物病院", "山田" });
+				dialog.cbbx_comment_title.SelectedIndex = 1;
+				title = dialog.m_printData.CommentTitle;
+				dialog.tbx_comment.Text = "お大事に";
+				dialog.cbx_print_comment.Checked = true;
+				dialog.rbtn_nextdate_input.Checked = true;
+				Leave(dialog.c1tbx_time, "25:70");
+				time = dialog.c1tbx_time.Text;
+				print = Record.Exception(() => dialog.btn_print.PerformClick());
+			}, out List<Form> seen);
+
+			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
+			Assert.Equal("山田", title);
+			Assert.Equal("", time);
+			Assert.Equal("お大事に", dialog.m_printData.Comment);
+			Assert.True(dialog.m_printData.PrintComment);
+			Assert.IsType<TypeInitializationException>(print);
+		}
 	}
 }
