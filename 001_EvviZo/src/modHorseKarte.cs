@@ -3,33 +3,33 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// The column names of the consultation history and comment tables the karte's medical memo reads
-	/// (DialogEkarteMedicalMemo). They throw
-	/// NotSupportedException.
+	/// The column names of the consultation history, comment and comment template tables the karte's medical memo
+	/// reads and writes (DialogEkarteMedicalMemo); the memo's horse is the pet. CONSULT_DEL_NULL is the value its
+	/// insert gives the deletion columns, COMMENT_GET_TEMPLATE_STR_PK_DEFAULT_PLACE the template place it reads.
 	/// </summary>
 	internal static class modHorseKarte
 	{
-		internal static string COMMENT_DATE { get { throw new NotSupportedException("modHorseKarte.COMMENT_DATE"); } }
-		internal static string COMMENT_GET_TEMPLATE_STR_PK_DEFAULT_PLACE { get { throw new NotSupportedException("modHorseKarte.COMMENT_GET_TEMPLATE_STR_PK_DEFAULT_PLACE"); } }
-		internal static string COMMENT_HORSE_ID { get { throw new NotSupportedException("modHorseKarte.COMMENT_HORSE_ID"); } }
-		internal static string COMMENT_TEMPLATE_GRP_ID { get { throw new NotSupportedException("modHorseKarte.COMMENT_TEMPLATE_GRP_ID"); } }
-		internal static string COMMENT_TEMPLATE_PLACE_ID { get { throw new NotSupportedException("modHorseKarte.COMMENT_TEMPLATE_PLACE_ID"); } }
-		internal static string COMMENT_TEMPLATE_RIREKI_ID { get { throw new NotSupportedException("modHorseKarte.COMMENT_TEMPLATE_RIREKI_ID"); } }
-		internal static string COMMENT_UPDATE_DATE { get { throw new NotSupportedException("modHorseKarte.COMMENT_UPDATE_DATE"); } }
-		internal static string CONSULT_CREATE_DATE { get { throw new NotSupportedException("modHorseKarte.CONSULT_CREATE_DATE"); } }
-		internal static string CONSULT_CREATOR { get { throw new NotSupportedException("modHorseKarte.CONSULT_CREATOR"); } }
-		internal static string CONSULT_DATE { get { throw new NotSupportedException("modHorseKarte.CONSULT_DATE"); } }
-		internal static string CONSULT_DEL_DATE { get { throw new NotSupportedException("modHorseKarte.CONSULT_DEL_DATE"); } }
-		internal static string CONSULT_DEL_FLAG { get { throw new NotSupportedException("modHorseKarte.CONSULT_DEL_FLAG"); } }
-		internal static string CONSULT_DEL_NULL { get { throw new NotSupportedException("modHorseKarte.CONSULT_DEL_NULL"); } }
-		internal static string CONSULT_NAIYO_DOC_MODE { get { throw new NotSupportedException("modHorseKarte.CONSULT_NAIYO_DOC_MODE"); } }
-		internal static string CONSULT_RIREKI_HORSE_ID { get { throw new NotSupportedException("modHorseKarte.CONSULT_RIREKI_HORSE_ID"); } }
-		internal static string CONSULT_RIREKI_ID { get { throw new NotSupportedException("modHorseKarte.CONSULT_RIREKI_ID"); } }
-		internal static string CONSULT_RIREKI_NO { get { throw new NotSupportedException("modHorseKarte.CONSULT_RIREKI_NO"); } }
-		internal static string CONSULT_UPDATER { get { throw new NotSupportedException("modHorseKarte.CONSULT_UPDATER"); } }
-		internal static string CONSULT_UPDATE_DATE { get { throw new NotSupportedException("modHorseKarte.CONSULT_UPDATE_DATE"); } }
-		internal static string CONSULT_USER_MODIFIED { get { throw new NotSupportedException("modHorseKarte.CONSULT_USER_MODIFIED"); } }
-		internal static string HORSE_HISTORY_NO { get { throw new NotSupportedException("modHorseKarte.HORSE_HISTORY_NO"); } }
-		internal static string HORSE_ID { get { throw new NotSupportedException("modHorseKarte.HORSE_ID"); } }
+		internal const string COMMENT_DATE = "comment_date";
+		internal const string COMMENT_GET_TEMPLATE_STR_PK_DEFAULT_PLACE = "default";
+		internal const string COMMENT_HORSE_ID = "pet_id";
+		internal const string COMMENT_TEMPLATE_GRP_ID = "grp_id";
+		internal const string COMMENT_TEMPLATE_PLACE_ID = "place_id";
+		internal const string COMMENT_TEMPLATE_RIREKI_ID = "rireki_id";
+		internal const string COMMENT_UPDATE_DATE = "comment_update_date";
+		internal const string CONSULT_CREATE_DATE = "create_date";
+		internal const string CONSULT_CREATOR = "creator";
+		internal const string CONSULT_DATE = "consult_date";
+		internal const string CONSULT_DEL_DATE = "del_date";
+		internal const string CONSULT_DEL_FLAG = "del_flag";
+		internal const string CONSULT_DEL_NULL = "NULL";
+		internal const string CONSULT_NAIYO_DOC_MODE = "naiyo_doc_mode";
+		internal const string CONSULT_RIREKI_HORSE_ID = "pet_id";
+		internal const string CONSULT_RIREKI_ID = "rireki_id";
+		internal const string CONSULT_RIREKI_NO = "rireki_no";
+		internal const string CONSULT_UPDATER = "updater";
+		internal const string CONSULT_UPDATE_DATE = "update_date";
+		internal const string CONSULT_USER_MODIFIED = "user_modified";
+		internal const string HORSE_HISTORY_NO = "history_no";
+		internal const string HORSE_ID = "pet_id";
 	}
 }

@@ -279,9 +279,6 @@ namespace EvviZo.Tests.Jobs
 				TextBox box = Control<TextBox>(memo, "tbx_memo");
 				box.Text = "経過観察 ";
 				box.SelectionStart = box.TextLength;
-				// The tabs' categories as Load lists them (Load stops before, at the template's columns in
-				// modHorseKarte, which have no value).
-				Reflect.Call(memo, "SetMedicalGrid");
 				C1.Win.C1FlexGrid.C1FlexGrid phrases = Control<C1.Win.C1FlexGrid.C1FlexGrid>(memo, "c1fg_cc");
 				Control<C1.Win.C1FlexGrid.C1FlexGrid>(memo, "c1fg_cc_category").Row = 1;
 				listed = phrases.Rows.Count - phrases.Rows.Fixed;
