@@ -416,6 +416,7 @@ namespace EvviZo
             else if (Operators.CompareString(cs, "neko_exam", false) == 0)
             {
                 frm_neko_exam_add = new DialogNekoExamAdd(mta.w, selected_day);
+                frm_neko_exam_add.FormClosing += NekoExamAdd_FormClosing;
                 frm_neko_exam_add.ShowDialog();
             }
             else if (Operators.CompareString(cs, "nyo_exam", false) == 0)
@@ -427,11 +428,13 @@ namespace EvviZo
             else if (Operators.CompareString(cs, "ben_exam", false) == 0)
             {
                 frm_ben_exam_add = new DialogBenExamAddEdit(selected_day);
+                frm_ben_exam_add.FormClosing += DialogBenExamAddEdit_Closing;
                 frm_ben_exam_add.ShowDialog();
             }
             else if (Operators.CompareString(cs, "kensa_exam", false) == 0)
             {
                 frm_kensa_addedit = new DialogKensaAddEdit(selected_day, mta);
+                frm_kensa_addedit.FormClosing += frm_kensa_addedit_FormClosing;
                 frm_kensa_addedit.ShowDialog(this);
                 // The notice is shown only when the dialog reports that it saved, not when it was
                 // just closed.

@@ -123,6 +123,35 @@ namespace EvviZo
 			}
 		}
 
+		// Enters a new record of a kind (an exam, a prevention record) on its day's consult (made when the day
+		// has none) with the insert its builder makes for the consult, and puts it among the consult's items;
+		// the record's id, or -1 when it could not be saved (told in a message).
+		private int AddConsultItem(string date, string itemType, Func<int, string> insertSql)
+		{
+			int historyId;
+			int itemId;
+			try
+			{
+				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				{
+					connection.Open();
+					SqlCommand command = connection.CreateCommand();
+					command.Transaction = connection.BeginTransaction();
+					historyId = GetHistoryId(date, command);
+					command.CommandText = insertSql(historyId);
+					itemId = Conversions.ToInteger(command.ExecuteScalar());
+					command.Transaction.Commit();
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return -1;
+			}
+			AddHistoryItem(historyId, itemType, itemId);
+			return itemId;
+		}
+
 		// Gives the pet a consult on the day (K makes it when the day has none) and shows it.
 		private void AddConsultDay(string date)
 		{

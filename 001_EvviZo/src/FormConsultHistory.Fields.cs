@@ -19,7 +19,9 @@ namespace EvviZo
 		private System.Windows.Forms.ContextMenuStrip mzz;
 		private bool mun;
 		private bool muo;
-		private w.x CurrentKarte;
+		// .11.cs reads the pet (mta), the clinic (msz), the vaccines (mup) and rabies records (mvc) and their
+		// chosen ids (mut, mvh) under these names.
+		private w.x CurrentKarte { get { return mta; } }
 		private System.Windows.Forms.ContextMenuStrip mxb;
 		private System.Data.DataTable muu = new System.Data.DataTable();
 		private System.Data.DataTable mvc = new System.Data.DataTable();
@@ -78,8 +80,8 @@ namespace EvviZo
 		private string mxu;
 		private string mxv;
 		private string mxw;
-		private System.Collections.Generic.List<int> selectedIdList;
-		private int selectedKyokenId;
+		private System.Collections.Generic.List<int> selectedIdList { get { return mut; } }
+		private int selectedKyokenId { get { return mvh; } set { mvh = value; } }
 		private string mxq;
 		private string mxo;
 		private System.Data.DataTable mwv;
@@ -92,8 +94,8 @@ namespace EvviZo
 		private System.Collections.Generic.List<int> mut = new System.Collections.Generic.List<int>();
 		private int muz;
 		private int mvh;
-		private System.Data.DataTable dataTableB;
-		private System.Data.DataTable dataTableE;
+		private System.Data.DataTable dataTableB { get { return mup; } }
+		private System.Data.DataTable dataTableE { get { return mvc; } }
 		private static int mwx;
 		private System.Data.DataTable myk;
 		private System.Data.DataTable mym;
@@ -122,7 +124,7 @@ namespace EvviZo
 		private string myx;
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
-		internal w.a Settings;
+		internal w.a Settings { get { return msz; } }
 		// The drawing pieces (.17.Designer.cs) read the karte's templates (mzl) and the day's tables
 		// under these names: the SOAP (myl, read by a), the medical record (mym, wq), the comments
 		// (mwv), the other exams (myo, nak) and the treatment (myp, x); the SOAP's and the comment's

@@ -17,10 +17,18 @@ namespace EvviZo
 			return LockCheckAnotherLock();
 		}
 
-		// .8.Designer.cs:660, .9.cs:254
+		// .8.Designer.cs:660, .9.cs:254: the filaria exam's edit opens on its row of the pet's filaria
+		// exams (mvi), with the dialog's constructor for a saved exam
 		private void __n1df697c51d78b5ec8221f245(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.__n1df697c51d78b5ec8221f245");
+			System.Data.DataRow[] rows = mvi.Select(Texts.FilterFilaExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			if (rows.Length > 0)
+			{
+				using (DialogFilariaExamAdd dialog = new DialogFilariaExamAdd(mta.w, rows[0]))
+				{
+					dialog.ShowDialog(this);
+				}
+			}
 		}
 
 		// .16.cs:86
@@ -53,10 +61,26 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.__nef2d127de37b942baad06145");
 		}
 
-		// 8.Designer.cs:287
+		// 8.Designer.cs:287: a heartworm record entered is saved on its consult day with the insert
+		// BuildFilariaSql (.11.cs) makes; no piece writes an edit's changes, so an edit saves nothing (-1)
 		private int a(EvviZo.DialogFilariaAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			if (!p0.m_is_registered)
+			{
+				return -1;
+			}
+			return AddConsultItem(p0.m_consult_date, (string)global::g.kk.anpv(), historyId => BuildFilariaSql(p0, historyId));
+		}
+
+		// 8.Designer.cs:379 (NomiAddEdit_FormClosing, which bound to a(object) without it): a flea record
+		// entered is saved on its consult day with the insert BuildNomiSql (.11.cs) makes; no piece writes
+		// an edit's changes
+		private void a(EvviZo.DialogNomiAddEdit p0)
+		{
+			if (p0.is_registered)
+			{
+				AddConsultItem(p0.m_consult_date, (string)global::g.kk.anpt(), historyId => BuildNomiSql(p0, historyId));
+			}
 		}
 
 		// 8.Designer.cs:458
@@ -65,16 +89,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// 8.Designer.cs:636
+		// 8.Designer.cs:636: the filaria exam entered is saved on its day with the insert .12.cs builds
 		private int a(EvviZo.DialogFilariaExamAdd p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			return AddConsultItem(p0.m_fila_exam_date, (string)global::g.kk.anqn(), historyId => a(p0, historyId) + (string)global::g.kk.yyi());
 		}
 
-		// 8.Designer.cs:681
+		// 8.Designer.cs:681: the cat exam entered is saved on its day with the insert .12.cs builds
 		private int a(EvviZo.DialogNekoExamAdd p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			return AddConsultItem(p0.neko_exam_date, (string)global::g.kk.anqj(), historyId => a(p0, historyId));
 		}
 
 		// 8.Designer.cs:758
@@ -95,16 +119,19 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .14.Designer.cs:624, .14.Designer.cs:691
+		// .14.Designer.cs:624, .14.Designer.cs:691, .14.Designer.cs:766: the urine or stool certificate
+		// is printed with the printer, paper, orientation and colour its print setting chose, centred
+		// by the setting's margins (two copies when the duplicate is checked)
 		private void a(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			PrintCertificate(p1, p0.lbl_prt_name.Text, p0.name_papersize, p0.m_pp_kbn, p0.string_idx, p0.string_source, document => p0.GetReportMargins(document, p1), p0.cbx_print_dupe.Checked);
 		}
 
-		// .14.Designer.cs:737
+		// .14.Designer.cs:737: the urine exam's part of its certificate, which CreateHistoryReport
+		// (FormConsultHistory_a.cs) makes from the exam's row
 		private C1.C1Report.C1Report a(string p0, System.Data.DataRow p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			return CreateHistoryReport(p0, p1);
 		}
 
 		// .15.cs:148, .15.cs:178, .15.cs:208, .15.cs:238
@@ -142,6 +169,13 @@ namespace EvviZo
 			}
 		}
 
+		// .21.designer.cs:760: the blood exam's edit saved; no piece writes an edit's changes (without this
+		// member the call bound to a(object), the list reader of .12.cs)
+		private void a(EvviZo.DialogKensaAddEdit p0)
+		{
+			throw new NotSupportedException("FormConsultHistory.a");
+		}
+
 		// .16.cs:658
 		private int a(int p0, string p1)
 		{
@@ -160,10 +194,54 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// 2.cs:559
+		// 2.cs:559, .14.Designer.cs:525, .14.Designer.cs:600: the blood exam's report goes to the print
+		// setting's preview when it asked for one (m_isPreview), else to its printer
 		private void a(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			if (p0.m_isPreview)
+			{
+				p0.ShowPreview(p1);
+				return;
+			}
+			PrintCertificate(p1, p0.gex, p0.m_paperName, p0.m_sourceName, p0.m_landscape, p0.m_color, document => p0.GetPrintMargins(document, p1), p0.cbx_print_dupe.Checked);
+		}
+
+		/// <summary>
+		/// Prints a certificate's report as the karte prints the certificates (.14.Designer.cs
+		/// a(FormPrintSettingCertificate, ...)): on the printer, paper, tray, orientation and colour
+		/// chosen, with the margins the print setting gives for the page; a failure is told in a message.
+		/// </summary>
+		private void PrintCertificate(C1.C1Report.C1Report report, string printer, string paper, string source, string landscape, string color, Func<System.Drawing.Printing.PrintDocument, System.Drawing.Printing.Margins> margins, bool duplicate)
+		{
+			try
+			{
+				System.Drawing.Printing.PrintDocument document = report.Document;
+				document.PrinterSettings.PrinterName = printer;
+				System.Drawing.Printing.PageSettings page = document.DefaultPageSettings;
+				foreach (System.Drawing.Printing.PaperSize size in document.PrinterSettings.PaperSizes)
+				{
+					if (size.PaperName == paper)
+					{
+						page.PaperSize = size;
+					}
+				}
+				foreach (System.Drawing.Printing.PaperSource tray in document.PrinterSettings.PaperSources)
+				{
+					if (tray.SourceName == source)
+					{
+						page.PaperSource = tray;
+					}
+				}
+				page.Landscape = landscape == (string)global::g.kk.abpn();
+				page.Color = color == (string)global::g.kk.abpn();
+				page.Margins = margins(document);
+				document.PrinterSettings.Copies = (short)(duplicate ? 2 : 1);
+				document.Print();
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show((string)global::g.kk.aemh() + ex.Message, (string)global::g.kk.aemi(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+			}
 		}
 
 		// .14.Designer.cs:651, .14.Designer.cs:733
@@ -215,10 +293,11 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.c");
 		}
 
-		// .10.cs:175, .10.cs:194, .10.cs:336, .10.cs:355
+		// .10.cs:175, 194, 336, 355, 468, 485, 641, 662: the record's check before a prevention record's
+		// edit or delete is the exams' check (CheckRequestState)
 		private bool checkConsultCertificateOutput(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
 		{
-			throw new NotSupportedException("FormConsultHistory.checkConsultCertificateOutput");
+			return CheckRequestState(p0, p1, ref p2);
 		}
 
 		// .7.cs:372, .7.cs:392, .7.cs:400
@@ -333,34 +412,43 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.copyPic");
 		}
 
-		// .10.cs:183
+		// .10.cs:183: the vaccine record's edit opens on its saved row, as VaccineEdit_Click
+		// (.8.Designer.cs) opens it
 		private void createHeartGuardFirstSettingToolStripMenuItem(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItem");
+			System.Data.DataTable table = new System.Data.DataTable();
+			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_VACCINE + global::g.kk.acgt() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0) + global::g.kk.yqa(), global::w.ac.Q))
+			{
+				adapter.Fill(table);
+			}
+			System.Data.DataRow row = table.Rows[0];
+			frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, row, Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ajkr()]), global::w.ac.pf, false) == 0);
+			frm_vac_edit.ShowDialog(this);
 		}
 
-		// .10.cs:651
+		// .10.cs:651: the rabies record's edit (OpenKyokenEdit, .8.Designer.cs)
 		private void createHeartGuardFirstSettingToolStripMenuItem_Kyoken(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItem_Kyoken");
+			OpenKyokenEdit(p0);
 		}
 
-		// .10.cs:346
+		// .10.cs:346: the heartworm record's edit (OpenFilariaEdit, .8.Designer.cs)
 		private void createHeartGuardFirstSettingToolStripMenuItemFilaria(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItemFilaria");
+			OpenFilariaEdit(p0);
 		}
 
-		// .10.cs:476
+		// .10.cs:476: the flea record's edit (OpenNomiEdit, .8.Designer.cs)
 		private void createHeartGuardFirstSettingToolStripMenuItemNomi(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.createHeartGuardFirstSettingToolStripMenuItemNomi");
+			OpenNomiEdit(p0);
 		}
 
-		// .5.cs:108
+		// .5.cs:108: the stool exam just saved gets its certificate's print setting, as its record's
+		// link offers it (we, .9.cs)
 		private void displayBenCurrent(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.displayBenCurrent");
+			we(p0);
 		}
 
 		// .18.Designer.cs:310, .18.Designer.cs:335
@@ -387,10 +475,11 @@ namespace EvviZo
 			s(p0, p1);
 		}
 
-		// .10.cs:700
+		// .10.cs:700: the record of the kind is deleted and taken off its consult's items
+		// (RemoveHistoryItem, .3.cs)
 		private void executeMemo(string p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.executeMemo");
+			RemoveHistoryItem(p0, p1);
 		}
 
 		// .8.cs:616 (yf's copy OnWebBrowserElementClick): the vaccine's links go to its dispatcher q
@@ -423,10 +512,11 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.FlowLayoutPanelResize");
 		}
 
-		// .10.cs:178, .10.cs:197, .10.cs:339, .10.cs:358
+		// .10.cs:178, 197, 339, 358, 471, 488, 644, 665, 710, 716: where the exams' links draw the karte
+		// again (wsh), the prevention records' do
 		private void focusSearchText()
 		{
-			throw new NotSupportedException("FormConsultHistory.focusSearchText");
+			wsh();
 		}
 
 		// .15.cs:638, .8.Designer.cs:671
@@ -457,10 +547,11 @@ namespace EvviZo
 			return null;
 		}
 
-		// .5.cs:101
+		// .5.cs:101: the stool exam entered is saved on its day with the insert updateSqlOfBenExam
+		// (.5.cs) builds
 		private int getGABenRowIdx(EvviZo.DialogBenExamAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.getGABenRowIdx");
+			return AddConsultItem(p0.ben_exam_date, (string)global::g.kk.anqd(), historyId => updateSqlOfBenExam(historyId, p0.ds_data) + (string)global::g.kk.yyi());
 		}
 
 		// .17.cs:557
@@ -583,10 +674,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.MakeBenSubReport");
 		}
 
-		// .8.cs:79
+		// .8.cs:79: the urine exam's part of the urine and stool certificate (CreateHistoryReport)
 		private C1.C1Report.C1Report MakeNyoSubReport(string p0, System.Data.DataRow p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.MakeNyoSubReport");
+			return CreateHistoryReport(p0, p1);
 		}
 
 		// .8.cs:604 (yf's copy OnWebBrowserElementClick): the cat exam's links go to its dispatcher G
@@ -685,10 +776,10 @@ namespace EvviZo
 			c(p0, p1);
 		}
 
-		// .10.cs:688
+		// .10.cs:688: a record changed meanwhile: the karte is drawn again (wsh)
 		private void refreshList()
 		{
-			throw new NotSupportedException("FormConsultHistory.refreshList");
+			wsh();
 		}
 
 		// .10.cs:107, .10.cs:278, .10.cs:430, .10.cs:583
@@ -746,10 +837,18 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ShowHistory");
 		}
 
-		// .9.cs:509
+		// .9.cs:509: the urine exam's edit opens on its row of the pet's urine exams (mvm), with the
+		// dialog's constructor for a saved exam
 		private void T(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.T");
+			System.Data.DataRow[] rows = mvm.Select(Texts.FilterNyoExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			if (rows.Length > 0)
+			{
+				using (DialogNyoExamAddEdit dialog = new DialogNyoExamAddEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]), mvn, rows[0]))
+				{
+					dialog.ShowDialog(this);
+				}
+			}
 		}
 
 		// .6.cs:270, .6.cs:293, .6.cs:383
@@ -759,10 +858,17 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 		}
 
-		// .15.cs:112, 2.cs:532
+		// .15.cs:112, 2.cs:532: the blood exam's certificate print setting for the record, as the other
+		// exams' links open theirs (wQ, we)
 		private void u(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.u");
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			DialogPrintSettingBloodCerti dialog = new DialogPrintSettingBloodCerti(DialogPrintSettingBloodCerti.PrintMode.One, new string[] { "" });
+			dialog.m_targetId = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0);
+			dialog.ShowDialog(this);
 		}
 
 		// .18.Designer.cs:612, .18.Designer.cs:625, .18.Designer.cs:645
@@ -831,10 +937,11 @@ namespace EvviZo
 			wx(p0);
 		}
 
-		// .8.Designer.cs:463, .8.Designer.cs:616
+		// .8.Designer.cs:463, .8.Designer.cs:616: the rabies record's certificate print setting, as its
+		// record's link opens it (wE)
 		private void wA(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wA");
+			vaccineCertificateSettingToolStripMenuItem2(p0);
 		}
 
 		// .15.cs:142, .8.Designer.cs:644, .9.cs:215
@@ -871,10 +978,10 @@ namespace EvviZo
 			exportMemoKyoken(p0);
 		}
 
-		// .15.cs:118
+		// .15.cs:118: the blood exam's link (mxk) goes where the other exams' go (ww, wg, w7, w8)
 		private void wD(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wD");
+			wvk((string)global::g.kk.anqq(), p0);
 		}
 
 		// .15.cs:358: d's link is createKyotuPrint's (.10.cs)
@@ -901,22 +1008,37 @@ namespace EvviZo
 			exportConsultCertificateFilaria(p0);
 		}
 
-		// .15.cs:431
+		// .15.cs:431: the SOAP's edit opens on its row of the day's SOAPs (myl, as wl finds it) and the
+		// day is read again once it is saved, as the SOAP entry does
 		private void wi(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wi");
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			System.Data.DataRow[] rows = myl.Select((string)global::g.kk.anox() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			if (rows.Length > 0)
+			{
+				DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(rows[0]);
+				if (dialog.ShowDialog(this) == DialogResult.OK)
+				{
+					F(mta.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
+				}
+			}
 		}
 
-		// .10.cs:615, .10.cs:648
+		// .10.cs:615, .10.cs:648: the pet's rabies records are read again (W, .16.cs), as the vaccines'
+		// are (LoadVaccineHistory)
 		private void willShowKyotuData()
 		{
-			throw new NotSupportedException("FormConsultHistory.willShowKyotuData");
+			mvc.Clear();
+			ReadKarteTable(W);
 		}
 
-		// .10.cs:474
+		// .10.cs:474: the pet's flea records are read again
 		private void willShowNomiData()
 		{
-			throw new NotSupportedException("FormConsultHistory.willShowNomiData");
+			LoadNomiHistory();
 		}
 
 		// .15.cs:304: K's link is createFilariaPrint's (.10.cs)
@@ -937,10 +1059,21 @@ namespace EvviZo
 			wW(p0);
 		}
 
-		// .15.cs:588
+		// .15.cs:588: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
 		private void wm(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wm");
+			if (!global::w.e.CheckLicense(true))
+			{
+				return;
+			}
+			string message = "";
+			if (!a(ConsultTypeEnum.MedicalMemo, p0, ref message))
+			{
+				MessageBox.Show(message, (string)global::g.kk.aoex(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				wsh();
+				return;
+			}
+			EditConsultComment(p0);
 		}
 
 		// .15.cs:340: s's link is createNomiPrint's (.10.cs)
@@ -1045,10 +1178,10 @@ namespace EvviZo
 			exportMemoMainLogic(p0, p1, p2);
 		}
 
-		// .9.cs:253
+		// .9.cs:253: the pet's filaria exams are read again (x, .15.cs)
 		private void wqd()
 		{
-			throw new NotSupportedException("FormConsultHistory.wqd");
+			ReadKarteTable(x);
 		}
 
 		// .15.Designer.cs:30
@@ -1057,10 +1190,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wqg");
 		}
 
-		// .9.cs:371, .9.cs:401
+		// .9.cs:371, .9.cs:401: the pet's cat exams are read again (c, .15.cs)
 		private void wqi()
 		{
-			throw new NotSupportedException("FormConsultHistory.wqi");
+			ReadKarteTable(c);
 		}
 
 		// .6.cs:126, .6.cs:165, .8.Designer.cs:632, .8.Designer.cs:677
@@ -1070,16 +1203,27 @@ namespace EvviZo
 			ShowConsultDay(wqv());
 		}
 
-		// .9.cs:508
+		// .9.cs:508: the pet's urine exams are read again (gq, .15.cs)
 		private void wqo()
 		{
-			throw new NotSupportedException("FormConsultHistory.wqo");
+			ReadKarteTable(gq);
 		}
 
-		// .9.cs:607
+		// .9.cs:607: the pet's stool exams are read again (F, .15.cs)
 		private void wqq()
 		{
-			throw new NotSupportedException("FormConsultHistory.wqq");
+			ReadKarteTable(F);
+		}
+
+		// Reads one of the karte's tables (the pet's records of a kind) with its reader on a connection
+		// of its own.
+		private void ReadKarteTable(Action<System.Data.SqlClient.SqlCommand> read)
+		{
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			{
+				connection.Open();
+				read(connection.CreateCommand());
+			}
 		}
 
 		// .12.designer.cs:501, .6.cs:62, .8.Designer.cs:426, .8.Designer.cs:733
@@ -1118,16 +1262,18 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wse");
 		}
 
-		// .8.Designer.cs:46, .9.cs:248, .9.cs:267, .9.cs:398
+		// .8.Designer.cs:46, .9.cs:248 ... 621, 2.cs:205 ... 596: the karte is drawn again with the day
+		// shown read again (wqk)
 		private void wsh()
 		{
-			throw new NotSupportedException("FormConsultHistory.wsh");
+			wqk();
 		}
 
-		// .11.cs:232
+		// .11.cs:232: the pet's vaccines are read again (LoadVaccineHistory), as the certificate's
+		// setting reads them (vaccineCertificateSettingToolStripMenuItem1)
 		private void wsm()
 		{
-			throw new NotSupportedException("FormConsultHistory.wsm");
+			LoadVaccineHistory();
 		}
 
 		// .15.Designer.cs:22
@@ -1195,10 +1341,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wuh");
 		}
 
-		// .21.designer.cs:742
+		// .21.designer.cs:742: the blood exam entered is saved on its day with the insert .12.cs builds
 		private int wum(EvviZo.DialogKensaAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wum");
+			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => a(p0, historyId));
 		}
 
 		// .12.cs:473
@@ -1243,10 +1389,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wvn");
 		}
 
-		// .14.cs:488, .9.cs:767
+		// .14.cs:488, .9.cs:767: the vaccines' ids in the order getVvpCode (.10.cs) reads them
 		private System.Collections.Generic.List<int> wvw(System.Collections.Generic.List<int> p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wvw");
+			return getVvpCode(p0);
 		}
 
 		// .13.cs:173
@@ -1255,16 +1401,17 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wvx");
 		}
 
-		// .14.cs:509, .9.cs:778
+		// .14.cs:509, .9.cs:778: the heartworm records' ids in the order getPhpCode (.10.cs) reads them
 		private System.Collections.Generic.List<int> wvy(System.Collections.Generic.List<int> p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wvy");
+			return getPhpCode(p0);
 		}
 
-		// .21.designer.cs:748
+		// .21.designer.cs:748: the blood exam just saved gets its certificate's print setting (u), as
+		// the other exams' entries open theirs after saving (.8.Designer.cs wa, wc, wQ)
 		private void wwe(int p0, int p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.wwe");
+			u(p0);
 		}
 
 		// .15.cs:322: K's link is createFilariaPrint's (.10.cs)
@@ -1279,16 +1426,20 @@ namespace EvviZo
 			exportMemo_VaccineV2(p0);
 		}
 
-		// .14.cs:530, .9.cs:789
+		// .14.cs:530, .9.cs:789: the flea records' ids in the order getPinCode (.10.cs) reads them
 		private System.Collections.Generic.List<int> x(System.Collections.Generic.List<int> p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.x");
+			return getPinCode(p0);
 		}
 
-		// .3.cs:210
+		// .3.cs:210: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
 		private int x(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.x");
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			{
+				connection.Open();
+				return GetHistoryId(p0, connection.CreateCommand());
+			}
 		}
 
 		// .7.cs:327, .7.cs:629, .7.cs:636, .7.cs:641

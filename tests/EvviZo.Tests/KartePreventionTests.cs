@@ -176,6 +176,43 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}
 	
+		// 項目別検査 entered on the day the karte offers: the entry's answer (registered, its day) reaches the
+		// karte as the dialog closes, and the karte saves it on the day's consult, whose connection is in w.ac,
+		// then releases the dialog.
+		[Fact]
+		public void BloodExamEnteredIsSavedOnItsDay()
+		{
+			FormConsultHistory karte = OpenKarte();
+			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", karte.mta);
+			dialog.is_registered = true;
+			dialog.kensadata.kensa_date = "2027/02/10";
+
+			Assert.Equal(new[] { Reflect.WacStop }, Run(() => karte.frm_kensa_addedit_FormClosing(dialog, new FormClosingEventArgs(CloseReason.UserClosing, false))));
+			Assert.True(dialog.IsDisposed);
+		}
+
+		// A flea record entered on a chosen day goes back to the karte, which saves it on the day's consult
+		// (up to its connection, in w.ac); a record without its medicine stays in the dialog.
+		[Fact]
+		public void FleaEnteredIsSavedOnItsDay()
+		{
+			FormConsultHistory karte = OpenKarte();
+			DialogNomiAddEdit dialog = new DialogNomiAddEdit(karte.mta, "2027/02/10", false);
+			dialog.FormClosing += (s, e) => Reflect.Call(karte, "FormClosed_selectedDayNomi", s, e);
+			bool keptWithoutMedicine = false;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				dialog.btn_add.PerformClick();
+				keptWithoutMedicine = dialog.Visible;
+				dialog.cbbx_medicine_name.Text = "フロントライン";
+				dialog.btn_add.PerformClick();
+			}, out List<Form> seen);
+
+			Assert.Empty(stops);
+			Assert.True(keptWithoutMedicine);
+			Assert.Equal(new[] { Reflect.WacStop }, seen.Where(f => f.GetType().Name == "MessageBoxForm").Select(Reflect.MessageOf));
+		}
+
 		// The links of a vaccine's and a filaria record's heading on the karte's page (certificate
 		// setting, consult certificate, memo) ask for the licence first; refused, no dialog of theirs
 		// opens.

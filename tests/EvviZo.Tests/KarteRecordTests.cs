@@ -57,13 +57,17 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// The filaria exam's certificate setting, the urine exam's consult certificate, the blood exam's
-		// edit and the comment's memo, each through its kind's dispatcher.
+		// The certificate settings of the filaria and blood exams (mxi), the edits of the urine exam, the
+		// blood exam, the comment and the SOAP (mxj) and the comment's delete (mxl), each through its kind's
+		// dispatcher.
 		[Theory]
 		[InlineData("mxi", "mxp")]
 		[InlineData("mxj", "mxr")]
 		[InlineData("mxj", "mxo")]
+		[InlineData("mxi", "mxo")]
 		[InlineData("mxl", "mxn")]
+		[InlineData("mxj", "mxn")]
+		[InlineData("mxj", "mxm")]
 		public void HeadingLinkAsksForTheLicence(string link, string kind)
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();
