@@ -257,10 +257,11 @@ namespace EvviZo
 			return CheckRequestState(p0, p1, ref p2);
 		}
 
-		// .15.Designer.cs:167
+		// .15.Designer.cs:167: the consult's fee items go onto the spec (its id, its number, the fee or
+		// set chosen) within SaveSpec's transaction, as SaveConsultHistory (.11.cs) writes them
 		private void a(System.Data.SqlClient.SqlCommand p0, int p1, int p2, int p3)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			SaveConsultHistory(p0, p1, p2, p3);
 		}
 
 		// 2.cs:555
