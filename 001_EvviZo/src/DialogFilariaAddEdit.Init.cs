@@ -256,6 +256,7 @@ namespace EvviZo
 			//
 			this.cbx_inject.Location = new System.Drawing.Point(324, 384);
 			this.cbx_inject.Name = "cbx_inject";
+			this.cbx_inject.Text = "注射";
 			this.cbx_inject.Size = new System.Drawing.Size(120, 20);
 			this.cbx_inject.TabIndex = 26;
 			this.cbx_inject.UseVisualStyleBackColor = true;
@@ -264,6 +265,7 @@ namespace EvviZo
 			//
 			this.cbx_month12.Location = new System.Drawing.Point(450, 384);
 			this.cbx_month12.Name = "cbx_month12";
+			this.cbx_month12.Text = "12月";
 			this.cbx_month12.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month12.TabIndex = 27;
 			this.cbx_month12.UseVisualStyleBackColor = true;
@@ -272,6 +274,7 @@ namespace EvviZo
 			//
 			this.cbx_month11.Location = new System.Drawing.Point(576, 384);
 			this.cbx_month11.Name = "cbx_month11";
+			this.cbx_month11.Text = "11月";
 			this.cbx_month11.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month11.TabIndex = 28;
 			this.cbx_month11.UseVisualStyleBackColor = true;
@@ -280,6 +283,7 @@ namespace EvviZo
 			//
 			this.cbx_month10.Location = new System.Drawing.Point(12, 510);
 			this.cbx_month10.Name = "cbx_month10";
+			this.cbx_month10.Text = "10月";
 			this.cbx_month10.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month10.TabIndex = 29;
 			this.cbx_month10.UseVisualStyleBackColor = true;
@@ -288,6 +292,7 @@ namespace EvviZo
 			//
 			this.cbx_month9.Location = new System.Drawing.Point(138, 510);
 			this.cbx_month9.Name = "cbx_month9";
+			this.cbx_month9.Text = "9月";
 			this.cbx_month9.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month9.TabIndex = 30;
 			this.cbx_month9.UseVisualStyleBackColor = true;
@@ -296,6 +301,7 @@ namespace EvviZo
 			//
 			this.cbx_month8.Location = new System.Drawing.Point(264, 510);
 			this.cbx_month8.Name = "cbx_month8";
+			this.cbx_month8.Text = "8月";
 			this.cbx_month8.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month8.TabIndex = 31;
 			this.cbx_month8.UseVisualStyleBackColor = true;
@@ -304,6 +310,7 @@ namespace EvviZo
 			//
 			this.cbx_month7.Location = new System.Drawing.Point(390, 510);
 			this.cbx_month7.Name = "cbx_month7";
+			this.cbx_month7.Text = "7月";
 			this.cbx_month7.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month7.TabIndex = 32;
 			this.cbx_month7.UseVisualStyleBackColor = true;
@@ -312,6 +319,7 @@ namespace EvviZo
 			//
 			this.cbx_month6.Location = new System.Drawing.Point(516, 510);
 			this.cbx_month6.Name = "cbx_month6";
+			this.cbx_month6.Text = "6月";
 			this.cbx_month6.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month6.TabIndex = 33;
 			this.cbx_month6.UseVisualStyleBackColor = true;
@@ -320,6 +328,7 @@ namespace EvviZo
 			//
 			this.cbx_month5.Location = new System.Drawing.Point(642, 510);
 			this.cbx_month5.Name = "cbx_month5";
+			this.cbx_month5.Text = "5月";
 			this.cbx_month5.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month5.TabIndex = 34;
 			this.cbx_month5.UseVisualStyleBackColor = true;
@@ -328,6 +337,7 @@ namespace EvviZo
 			//
 			this.cbx_month4.Location = new System.Drawing.Point(12, 536);
 			this.cbx_month4.Name = "cbx_month4";
+			this.cbx_month4.Text = "4月";
 			this.cbx_month4.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month4.TabIndex = 35;
 			this.cbx_month4.UseVisualStyleBackColor = true;
@@ -336,6 +346,7 @@ namespace EvviZo
 			//
 			this.cbx_month3.Location = new System.Drawing.Point(138, 536);
 			this.cbx_month3.Name = "cbx_month3";
+			this.cbx_month3.Text = "3月";
 			this.cbx_month3.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month3.TabIndex = 36;
 			this.cbx_month3.UseVisualStyleBackColor = true;
@@ -344,6 +355,7 @@ namespace EvviZo
 			//
 			this.cbx_month2.Location = new System.Drawing.Point(264, 536);
 			this.cbx_month2.Name = "cbx_month2";
+			this.cbx_month2.Text = "2月";
 			this.cbx_month2.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month2.TabIndex = 37;
 			this.cbx_month2.UseVisualStyleBackColor = true;
@@ -352,6 +364,7 @@ namespace EvviZo
 			//
 			this.cbx_month1.Location = new System.Drawing.Point(390, 536);
 			this.cbx_month1.Name = "cbx_month1";
+			this.cbx_month1.Text = "1月";
 			this.cbx_month1.Size = new System.Drawing.Size(120, 20);
 			this.cbx_month1.TabIndex = 38;
 			this.cbx_month1.UseVisualStyleBackColor = true;
@@ -375,54 +388,63 @@ namespace EvviZo
 			//
 			this.lbl_jump_1year.Location = new System.Drawing.Point(12, 570);
 			this.lbl_jump_1year.Name = "lbl_jump_1year";
+			this.lbl_jump_1year.Text = "1年";
 			this.lbl_jump_1year.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_6month
 			//
 			this.lbl_jump_6month.Location = new System.Drawing.Point(118, 570);
 			this.lbl_jump_6month.Name = "lbl_jump_6month";
+			this.lbl_jump_6month.Text = "6ヶ月";
 			this.lbl_jump_6month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_3month
 			//
 			this.lbl_jump_3month.Location = new System.Drawing.Point(224, 570);
 			this.lbl_jump_3month.Name = "lbl_jump_3month";
+			this.lbl_jump_3month.Text = "3ヶ月";
 			this.lbl_jump_3month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_1month
 			//
 			this.lbl_jump_1month.Location = new System.Drawing.Point(330, 570);
 			this.lbl_jump_1month.Name = "lbl_jump_1month";
+			this.lbl_jump_1month.Text = "1ヶ月";
 			this.lbl_jump_1month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_2month
 			//
 			this.lbl_jump_2month.Location = new System.Drawing.Point(436, 570);
 			this.lbl_jump_2month.Name = "lbl_jump_2month";
+			this.lbl_jump_2month.Text = "2ヶ月";
 			this.lbl_jump_2month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_4month
 			//
 			this.lbl_jump_4month.Location = new System.Drawing.Point(542, 570);
 			this.lbl_jump_4month.Name = "lbl_jump_4month";
+			this.lbl_jump_4month.Text = "4ヶ月";
 			this.lbl_jump_4month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_5month
 			//
 			this.lbl_jump_5month.Location = new System.Drawing.Point(648, 570);
 			this.lbl_jump_5month.Name = "lbl_jump_5month";
+			this.lbl_jump_5month.Text = "5ヶ月";
 			this.lbl_jump_5month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_7month
 			//
 			this.lbl_jump_7month.Location = new System.Drawing.Point(12, 596);
 			this.lbl_jump_7month.Name = "lbl_jump_7month";
+			this.lbl_jump_7month.Text = "7ヶ月";
 			this.lbl_jump_7month.Size = new System.Drawing.Size(100, 20);
 			//
 			// lbl_jump_8month
 			//
 			this.lbl_jump_8month.Location = new System.Drawing.Point(118, 596);
 			this.lbl_jump_8month.Name = "lbl_jump_8month";
+			this.lbl_jump_8month.Text = "8ヶ月";
 			this.lbl_jump_8month.Size = new System.Drawing.Size(100, 20);
 			//
 			// gbx_interval
@@ -436,6 +458,7 @@ namespace EvviZo
 			//
 			this.rbtn_6month.Location = new System.Drawing.Point(430, 596);
 			this.rbtn_6month.Name = "rbtn_6month";
+			this.rbtn_6month.Text = "6ヶ月";
 			this.rbtn_6month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_6month.TabIndex = 51;
 			this.rbtn_6month.UseVisualStyleBackColor = true;
@@ -444,6 +467,7 @@ namespace EvviZo
 			//
 			this.rbtn_12month.Location = new System.Drawing.Point(556, 596);
 			this.rbtn_12month.Name = "rbtn_12month";
+			this.rbtn_12month.Text = "12ヶ月";
 			this.rbtn_12month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_12month.TabIndex = 52;
 			this.rbtn_12month.UseVisualStyleBackColor = true;
@@ -452,6 +476,7 @@ namespace EvviZo
 			//
 			this.btn_pvnt_recmd.Location = new System.Drawing.Point(682, 596);
 			this.btn_pvnt_recmd.Name = "btn_pvnt_recmd";
+			this.btn_pvnt_recmd.Text = "推奨";
 			this.btn_pvnt_recmd.Size = new System.Drawing.Size(88, 28);
 			this.btn_pvnt_recmd.TabIndex = 53;
 			this.btn_pvnt_recmd.UseVisualStyleBackColor = true;
@@ -462,7 +487,7 @@ namespace EvviZo
 			this.btn_next_date.Name = "btn_next_date";
 			this.btn_next_date.Size = new System.Drawing.Size(88, 28);
 			this.btn_next_date.TabIndex = 54;
-			this.btn_next_date.Text = "次へ";
+			this.btn_next_date.Text = "次回日";
 			this.btn_next_date.UseVisualStyleBackColor = true;
 			//
 			// btn_set_consult_date
@@ -587,75 +612,151 @@ namespace EvviZo
 
 		private void lbl_jump_1year_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(12);
 		}
 
 		private void lbl_jump_6month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(6);
 		}
 
 		private void lbl_jump_3month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(3);
 		}
 
 		private void lbl_jump_1month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(1);
 		}
 
 		private void lbl_jump_2month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(2);
 		}
 
 		private void lbl_jump_4month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(4);
 		}
 
 		private void lbl_jump_5month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(5);
 		}
 
 		private void lbl_jump_7month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(7);
 		}
 
 		private void lbl_jump_8month_Click(object sender, EventArgs e)
 		{
+			JumpNextDate(8);
 		}
 
 		private void rbtn_6month_CheckedChanged(object sender, EventArgs e)
 		{
+			// 注射の間隔: 6か月なら次回は6か月後
+			if (rbtn_6month.Checked)
+			{
+				m_interval = 6;
+				JumpNextDate(6);
+			}
 		}
 
 		private void rbtn_12month_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_12month.Checked)
+			{
+				m_interval = 12;
+				JumpNextDate(12);
+			}
 		}
 
 		private void btn_pvnt_recmd_Click(object sender, EventArgs e)
 		{
+			// 推奨: 病院の推奨する投薬月 (印刷設定の投薬月) を月のチェックに写す
+			DataTable months = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + w.ac.MST_PVNT_PRT_FILA_MONTH, w.ac.tsd))
+				{
+					adapter.Fill(months);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			if (months.Rows.Count == 0)
+			{
+				return;
+			}
+			CheckBox[] boxes = MonthBoxes();
+			for (int i = 0; i < 12; i++)
+			{
+				object value = months.Rows[0]["month_" + (i + 1).ToString("00")];
+				boxes[i].Checked = !Information.IsDBNull(value) && Conversions.ToBoolean(value);
+			}
 		}
 
 		private void btn_next_date_Click(object sender, EventArgs e)
 		{
+			// 次回の日をカレンダーで選ぶ
+			string day = PickDay(Information.IsDate(tbx_next_date.Text) ? tbx_next_date.Text : current_date);
+			if (day != null)
+			{
+				tbx_next_date.Text = day;
+				LabelEx_Selected_Cancel();
+			}
 		}
 
 		private void btn_set_consult_date_Click(object sender, EventArgs e)
 		{
 			if (Information.IsDate(m_consult_date))
 			{
-				fila_date = Conversions.ToDate(m_consult_date).ToString("yyyy/MM/dd");
-				current_date = fila_date;
+				ShowDate(m_consult_date);
 			}
 		}
 
 		private void btn_edit_fila_date_Click(object sender, EventArgs e)
 		{
+			// 投薬日をカレンダーで選び直す
+			string day = PickDay(current_date);
+			if (day != null)
+			{
+				ShowDate(day);
+			}
 		}
 
 		private void tbx_next_date_Leave(object sender, EventArgs e)
 		{
+			// 日付でない入力は入る前の値に戻し、日付は yyyy/MM/dd に揃える。手で変えた次回日は期間の選択を外す
+			string text = tbx_next_date.Text.Trim();
+			if (text.Length == 0)
+			{
+				tbx_next_date.Text = "";
+			}
+			else if (!Information.IsDate(text))
+			{
+				tbx_next_date.Text = m_next_date_entered;
+				return;
+			}
+			else
+			{
+				tbx_next_date.Text = Conversions.ToDate(text).ToString("yyyy/MM/dd");
+			}
+			if (tbx_next_date.Text != m_next_date_entered)
+			{
+				LabelEx_Selected_Cancel();
+			}
 		}
 
 		private void tbx_next_date_Enter(object sender, EventArgs e)
 		{
+			m_next_date_entered = tbx_next_date.Text;
 		}
 
 		private void btn_add_Click(object sender, EventArgs e)
@@ -670,43 +771,80 @@ namespace EvviZo
 
 		private void cbbx_medicine_name_KeyDown(object sender, KeyEventArgs e)
 		{
+			if (e.KeyCode == Keys.Enter)
+			{
+				SelectNextControl(cbbx_medicine_name, true, true, true, true);
+			}
 		}
 
 		private void cbbx_medicine_name_TextChanged(object sender, EventArgs e)
 		{
+			UpdateButtons();
 		}
 
 		private void cbbx_medicine_name_DropDownClosed(object sender, EventArgs e)
 		{
+			ApplyMedicine();
 		}
 
 		private void cbbx_medicine_name_DropDown(object sender, EventArgs e)
 		{
+			if (cbbx_medicine_name.Items.Count == 0)
+			{
+				ListMedicines();
+			}
 		}
 
 		private void cbbx_medicine_name_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// 一覧を開いている間の選択は閉じたとき (DropDownClosed) に反映する
+			if (!cbbx_medicine_name.DroppedDown)
+			{
+				ApplyMedicine();
+			}
 		}
 
 		private void cbbx_medicine_name_Leave(object sender, EventArgs e)
 		{
+			cbbx_medicine_name.Text = cbbx_medicine_name.Text.Trim();
 		}
 
 		private void cbbx_medicine_name_Enter(object sender, EventArgs e)
 		{
+			cbbx_medicine_name.SelectAll();
 		}
 
 		private void DateChanged(object sender, EventArgs e)
 		{
+			ShowDate(pkscal.SelectedDay);
 		}
 
 		private void cbx_inject_CheckedChanged(object sender, EventArgs e)
 		{
 			is_inject = cbx_inject.Checked;
+			// 注射のときだけ間隔 (6か月・12か月) を選ぶ
+			rbtn_6month.Enabled = is_inject;
+			rbtn_12month.Enabled = is_inject;
 		}
 
 		private void cbx_month_clicked(object sender, EventArgs e)
 		{
+			// 投薬月を変えたら、次回は投薬日の後の最初の投薬月 (同じ日付)
+			if (!Information.IsDate(current_date))
+			{
+				return;
+			}
+			CheckBox[] boxes = MonthBoxes();
+			DateTime date = Conversions.ToDate(current_date);
+			for (int months = 1; months <= 12; months++)
+			{
+				if (boxes[date.AddMonths(months).Month - 1].Checked)
+				{
+					tbx_next_date.Text = date.AddMonths(months).ToString("yyyy/MM/dd");
+					LabelEx_Selected_Cancel();
+					return;
+				}
+			}
 		}
 
 		private void btn_edit_Click(object sender, EventArgs e)
@@ -734,6 +872,7 @@ namespace EvviZo
 			m_current_form_type = list_mode ? 2 : 0;
 			fila_date = Information.IsDate(consult_date) ? Conversions.ToDate(consult_date).ToString("yyyy/MM/dd") : DateAndTime.Today.ToString("yyyy/MM/dd");
 			current_date = fila_date;
+			Load += DialogFilariaAddEdit_Load;
 		}
 
 		/// <summary>
@@ -745,6 +884,7 @@ namespace EvviZo
 			m_consult_date = "";
 			m_current_form_type = 1;
 			fila_id = Conversions.ToInteger(row[0]);
+			Load += DialogFilariaAddEdit_Load;
 		}
 
 		/// <summary>
@@ -760,6 +900,8 @@ namespace EvviZo
 			fila_date = Conversions.ToDate(current_date).ToString("yyyy/MM/dd");
 			fila_name = cbbx_medicine_name.Text.Trim();
 			fila_date_next = tbx_next_date.Text.Trim();
+			quantity = tbx_quantity.Text.Trim();
+			serial_no = tbx_serial_no.Text.Trim();
 			is_inject = cbx_inject.Checked;
 			monthlist.Clear();
 			foreach (CheckBox month in new CheckBox[] { cbx_month1, cbx_month2, cbx_month3, cbx_month4, cbx_month5, cbx_month6, cbx_month7, cbx_month8, cbx_month9, cbx_month10, cbx_month11, cbx_month12 })
@@ -767,6 +909,164 @@ namespace EvviZo
 				monthlist.Add(month.Checked);
 			}
 			return true;
+		}
+
+		/// <summary>
+		/// The next date entered before the user typed in the box; a text that is no date goes back to it.
+		/// </summary>
+		private string m_next_date_entered = "";
+
+		private void DialogFilariaAddEdit_Load(object sender, EventArgs e)
+		{
+			btn_add.Visible = m_current_form_type != 1;
+			btn_edit.Visible = m_current_form_type == 1;
+			lbl_consulte_date.Text = m_consult_date;
+			btn_set_consult_date.Enabled = Information.IsDate(m_consult_date);
+			cbx_inject_CheckedChanged(cbx_inject, EventArgs.Empty);
+			ShowDate(current_date);
+		}
+
+		/// <summary>
+		/// Shows the day of the medicine on its label and the calendar; the day the record is saved with.
+		/// </summary>
+		private void ShowDate(string day)
+		{
+			if (!Information.IsDate(day))
+			{
+				return;
+			}
+			current_date = Conversions.ToDate(day).ToString("yyyy/MM/dd");
+			lbl_date.Text = current_date;
+			pkscal.SelectedDay = current_date;
+			UpdateButtons();
+		}
+
+		/// <summary>
+		/// The next date is the day of the medicine plus the months of the period chosen; its label is
+		/// marked as chosen.
+		/// </summary>
+		private void JumpNextDate(int months)
+		{
+			if (!Information.IsDate(current_date))
+			{
+				return;
+			}
+			tbx_next_date.Text = Conversions.ToDate(current_date).AddMonths(months).ToString("yyyy/MM/dd");
+			LabelEx label = JumpLabel(months);
+			if (label != null)
+			{
+				LabelEx_Selected(ref label);
+			}
+		}
+
+		private LabelEx JumpLabel(int months)
+		{
+			switch (months)
+			{
+				case 1: return lbl_jump_1month;
+				case 2: return lbl_jump_2month;
+				case 3: return lbl_jump_3month;
+				case 4: return lbl_jump_4month;
+				case 5: return lbl_jump_5month;
+				case 6: return lbl_jump_6month;
+				case 7: return lbl_jump_7month;
+				case 8: return lbl_jump_8month;
+				case 12: return lbl_jump_1year;
+				default: return null;
+			}
+		}
+
+		private CheckBox[] MonthBoxes()
+		{
+			return new CheckBox[] { cbx_month1, cbx_month2, cbx_month3, cbx_month4, cbx_month5, cbx_month6, cbx_month7, cbx_month8, cbx_month9, cbx_month10, cbx_month11, cbx_month12 };
+		}
+
+		/// <summary>
+		/// Add and edit work with a day and a medicine.
+		/// </summary>
+		private void UpdateButtons()
+		{
+			bool ok = Information.IsDate(current_date) && cbbx_medicine_name.Text.Trim().Length > 0;
+			btn_add.Enabled = ok;
+			btn_edit.Enabled = ok;
+		}
+
+		/// <summary>
+		/// The day chosen on the calendar (FormSelectConsultDay), or null when it is closed without OK.
+		/// </summary>
+		private string PickDay(string day)
+		{
+			using (FormSelectConsultDay calendar = new FormSelectConsultDay())
+			{
+				if (Information.IsDate(day))
+				{
+					calendar.selected_day = Conversions.ToDate(day).ToString("yyyy/MM/dd");
+				}
+				calendar.ShowDialog(this);
+				return calendar.is_ok && Information.IsDate(calendar.selected_day) ? Conversions.ToDate(calendar.selected_day).ToString("yyyy/MM/dd") : null;
+			}
+		}
+
+		/// <summary>
+		/// Lists the medicines of the heartworm master (MST_FILARIA) in the medicine box, in their order.
+		/// </summary>
+		private void ListMedicines()
+		{
+			DataTable medicines = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + w.ac.MST_FILARIA + " ORDER BY disp_order", w.ac.tsd))
+				{
+					adapter.Fill(medicines);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			datatable_hospital = medicines;
+			cbbx_medicine_name.Items.Clear();
+			foreach (DataRow row in medicines.Rows)
+			{
+				cbbx_medicine_name.Items.Add(Conversions.ToString(row["fila_name"]));
+			}
+		}
+
+		/// <summary>
+		/// The medicine chosen sets how its next date is found, as the master holds it: an injection
+		/// lasts 6 or 12 months; otherwise a fixed interval of months (nextday_type 3) or the
+		/// recommended months (nextday_type 1) give the next date.
+		/// </summary>
+		private void ApplyMedicine()
+		{
+			if (datatable_hospital == null)
+			{
+				return;
+			}
+			foreach (DataRow row in datatable_hospital.Rows)
+			{
+				if (Conversions.ToString(row["fila_name"]) != cbbx_medicine_name.Text)
+				{
+					continue;
+				}
+				int intervals = Conversions.ToInteger(row["intervals"]);
+				cbx_inject.Checked = Conversions.ToBoolean(row["inject_flg"]);
+				if (cbx_inject.Checked)
+				{
+					rbtn_6month.Checked = intervals == 6;
+					rbtn_12month.Checked = intervals != 6;
+				}
+				else if (Conversions.ToInteger(row["nextday_type"]) == 3)
+				{
+					JumpNextDate(intervals);
+				}
+				else if (Conversions.ToInteger(row["nextday_type"]) == 1)
+				{
+					btn_pvnt_recmd_Click(btn_pvnt_recmd, EventArgs.Empty);
+				}
+				return;
+			}
 		}
 	}
 }

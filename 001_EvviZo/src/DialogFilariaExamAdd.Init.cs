@@ -2,6 +2,7 @@ using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
 using System.Data;
+using System.Data.SqlClient;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -412,6 +413,31 @@ namespace EvviZo
 
 		private void lbl_fk_date_TextChanged(object sender, EventArgs e)
 		{
+			// 検査日が決まったら、その日より前のこのペットの直近2回の検査結果を並べる
+			lbl_fk_date_ver2.Text = lbl_fk_date.Text;
+			if (!Information.IsDate(lbl_fk_date.Text))
+			{
+				return;
+			}
+			DataTable exams = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 2 e.* FROM " + w.ac.TBL_FILA_EXAM + " e INNER JOIN " + w.ac.TBL_CONSULT_HISTORY + " h ON h.history_id = e.history_id WHERE h.gairai_id = @pet_id AND e.fila_exam_date < @exam_date ORDER BY e.fila_exam_date DESC", w.ac.Q))
+				{
+					adapter.SelectCommand.Parameters.AddWithValue("@pet_id", pet_id);
+					adapter.SelectCommand.Parameters.AddWithValue("@exam_date", Conversions.ToDate(lbl_fk_date.Text).ToString("yyyy/MM/dd"));
+					adapter.Fill(exams);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			is_getOldFilaResultData = exams.Rows.Count > 0;
+			getOldFilaResultData = is_getOldFilaResultData ? exams.Rows[0] : null;
+			ShowOldResult(exams, 0, lbl_mf_dateresult_last, lbl_antigen_dateresult_last, lbl_outorder_dateresult_last);
+			ShowOldResult(exams, 1, lbl_mf_dateresult_secondlast, lbl_antigen_dateresult_secondlast, lbl_outorder_dateresult_secondlast);
 		}
 
 		private void DialogFilariaExamAdd_Load(object sender, EventArgs e)
@@ -465,6 +491,28 @@ namespace EvviZo
 			{
 				m_fk_dataset.is_ver2 = true;
 			}
+		}
+
+		/// <summary>
+		/// Shows one earlier exam (index 0 the last, 1 the one before) as its date and result per test
+		/// (microfilaria, antigen, outside lab); no such exam leaves the labels empty.
+		/// </summary>
+		private void ShowOldResult(DataTable exams, int index, Label mf, Label antigen, Label outorder)
+		{
+			string[] results = new string[] { "", "", "" };
+			if (exams.Rows.Count > index)
+			{
+				DataRow row = exams.Rows[index];
+				string date = Conversions.ToString(row["fila_exam_date"]);
+				string[] columns = new string[] { "result_mf", "result_antigen", "result_outer" };
+				for (int i = 0; i < columns.Length; i++)
+				{
+					results[i] = Information.IsDBNull(row[columns[i]]) ? "" : date + " " + Conversions.ToString(row[columns[i]]);
+				}
+			}
+			mf.Text = results[0];
+			antigen.Text = results[1];
+			outorder.Text = results[2];
 		}
 	}
 }

@@ -628,10 +628,17 @@ namespace EvviZo
 
 		private void cbbx_area_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			// Enter で次の入力へ
+			if (e.KeyChar == (char)Keys.Return)
+			{
+				e.Handled = true;
+				SelectNextControl(cbbx_area, true, true, true, true);
+			}
 		}
 
 		private void cbbx_area_TextChanged(object sender, EventArgs e)
 		{
+			ShowKyokenNoWarning();
 		}
 
 		private void btn_edit_Click(object sender, EventArgs e)
@@ -651,27 +658,82 @@ namespace EvviZo
 
 		private void tbx_datetime_Enter(object sender, EventArgs e)
 		{
-			m_old_datetime = ((TextBox)sender).Text;
+			// Focus comes back here after a refused day (tbx_datetime_Leave): keep the day to go back to.
+			string text = ((TextBox)sender).Text;
+			if (text.Length == 0 || Information.IsDate(text))
+			{
+				m_old_datetime = text;
+			}
 		}
 
 		private void btn_kyoken_calendar_Click(object sender, EventArgs e)
 		{
+			// 登録日をカレンダーで選ぶ
+			using (FormSelectConsultDay calendar = new FormSelectConsultDay())
+			{
+				if (Information.IsDate(tbx_kyoken_reg_date.Text))
+				{
+					calendar.selected_day = Conversions.ToDate(tbx_kyoken_reg_date.Text).ToString("yyyy/MM/dd");
+				}
+				calendar.ShowDialog(this);
+				if (calendar.is_ok && Information.IsDate(calendar.selected_day))
+				{
+					tbx_kyoken_reg_date.Text = Conversions.ToDate(calendar.selected_day).ToString("yyyy/MM/dd");
+				}
+			}
 		}
 
 		private void tbx_kyoken_no_TextChanged(object sender, EventArgs e)
 		{
+			targetKyokenNo = tbx_kyoken_no.Text.Trim();
+			// 猶予の番号を鑑札番号と同じにしているときは、それも写す
+			if (cbx_postpone_kyoken_no.Checked)
+			{
+				tbx_postpone_regist_no.Text = targetKyokenNo;
+			}
+			ShowKyokenNoWarning();
 		}
 
 		private void cbbx_postpone_reason_KeyPress(object sender, KeyPressEventArgs e)
 		{
+			if (e.KeyChar == (char)Keys.Return)
+			{
+				e.Handled = true;
+				SelectNextControl(cbbx_postpone_reason, true, true, true, true);
+			}
 		}
 
 		private void cbx_postpone_CheckedChanged(object sender, EventArgs e)
 		{
+			// 猶予: 注射の欄に代えて猶予の欄 (理由・期間・番号) を入れる
+			pnl_postpone_info.Enabled = cbx_postpone.Checked;
+			pnl_kyoken_info.Enabled = !cbx_postpone.Checked;
+			cbbx_postpone_reason.Enabled = cbx_postpone.Checked;
+			tbx_postpone_range.Enabled = cbx_postpone.Checked && !cbx_postpone_fiscal_year.Checked;
+			tbx_postpone_regist_no.Enabled = cbx_postpone.Checked && !cbx_postpone_kyoken_no.Checked;
+			cbx_postpone_fiscal_year.Enabled = cbx_postpone.Checked;
+			cbx_postpone_kyoken_no.Enabled = cbx_postpone.Checked;
+			if (cbx_postpone.Checked && cbbx_postpone_reason.Items.Count == 0)
+			{
+				foreach (DataRow row in dtb_kyoken_except_products_reason.Rows)
+				{
+					cbbx_postpone_reason.Items.Add(Conversions.ToString(row["reason"]));
+				}
+			}
 		}
 
 		private void cbx_postpone_fiscal_year_CheckedChanged(object sender, EventArgs e)
 		{
+			// 年度末まで: 猶予の期間は登録日の年度 (4月から翌3月) の終わりまで
+			tbx_postpone_range.Enabled = cbx_postpone.Checked && !cbx_postpone_fiscal_year.Checked;
+			if (!cbx_postpone_fiscal_year.Checked)
+			{
+				return;
+			}
+			DateTime day = Information.IsDate(tbx_kyoken_reg_date.Text) ? Conversions.ToDate(tbx_kyoken_reg_date.Text) : DateAndTime.Today;
+			int fiscal_year = day.Month >= 4 ? day.Year : day.Year - 1;
+			targetFiscalYear = Conversions.ToString(fiscal_year);
+			tbx_postpone_range.Text = new DateTime(fiscal_year + 1, 3, 31).ToString("yyyy/MM/dd");
 		}
 
 		private void btn_additon_Click(object sender, EventArgs e)
@@ -683,14 +745,22 @@ namespace EvviZo
 
 		private void cbx_postpone_kyoken_no_CheckedChanged(object sender, EventArgs e)
 		{
+			// 猶予の番号に鑑札番号を使う
+			tbx_postpone_regist_no.Enabled = cbx_postpone.Checked && !cbx_postpone_kyoken_no.Checked;
+			if (cbx_postpone_kyoken_no.Checked)
+			{
+				tbx_postpone_regist_no.Text = tbx_kyoken_no.Text.Trim();
+			}
 		}
 
 		private void btn_product_name_default_Click(object sender, EventArgs e)
 		{
+			SetDefaultItem(cbbx_product_name, "SELECT ProductName FROM " + global::w.ac.PVNT_KYOKEN_PRODUCT_NAME + " ORDER BY Seq");
 		}
 
 		private void btn_manufacturer_default_Click(object sender, EventArgs e)
 		{
+			SetDefaultItem(cbbx_manufacturer, "SELECT Manufacturer FROM " + global::w.ac.MST_PVNT_PRODUCT_MANUFACTURER + " ORDER BY Seq");
 		}
 
 		/// <summary>
@@ -739,12 +809,54 @@ namespace EvviZo
 		private void DialogKyokenAddEdit_Load(object sender, EventArgs e)
 		{
 			GetCboItems();
+			cbx_postpone_CheckedChanged(cbx_postpone, EventArgs.Empty);
 			btn_add.Visible = editMode == 0;
 			btn_edit.Visible = editMode == 1;
 			btn_set_consult_date.Enabled = Information.IsDate(m_consult_date);
 			if (editMode == 0 && Information.IsDate(m_consult_date))
 			{
 				tbx_kyoken_reg_date.Text = Conversions.ToDate(m_consult_date).ToString((string)global::g.kk.ydn());
+			}
+		}
+
+		/// <summary>
+		/// Warns when the tag number differs from the one the dog was last registered with in the same
+		/// area (a dog keeps its number within its area).
+		/// </summary>
+		private void ShowKyokenNoWarning()
+		{
+			string number = tbx_kyoken_no.Text.Trim();
+			lbl_warn_kyoken_no.Text = "前回の鑑札番号と異なります";
+			lbl_warn_kyoken_no.Visible = number.Length > 0 && lbl_kyoken_no_last.Text.Length > 0 && number != lbl_kyoken_no_last.Text && cbbx_area.Text.Trim() == lbl_kyoken_area_last.Text;
+		}
+
+		/// <summary>
+		/// Lists the master's names (the query's first column, in its order) in the box and enters the
+		/// first, the default.
+		/// </summary>
+		private void SetDefaultItem(ComboBox box, string sql)
+		{
+			DataTable names = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.tsd))
+				{
+					adapter.Fill(names);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			box.Items.Clear();
+			foreach (DataRow row in names.Rows)
+			{
+				box.Items.Add(Conversions.ToString(row[0]));
+			}
+			if (box.Items.Count > 0)
+			{
+				box.SelectedIndex = 0;
 			}
 		}
 	}

@@ -394,18 +394,31 @@ namespace EvviZo
 
 		private void cbbx_medicine_name_TextChanged(object sender, EventArgs e)
 		{
+			// 追加・編集は薬の名前があるときだけ
+			btn_add.Enabled = cbbx_medicine_name.Text.Trim().Length > 0;
+			btn_edit.Enabled = btn_add.Enabled;
 		}
 
 		private void cbbx_medicine_name_DropDownClosed(object sender, EventArgs e)
 		{
+			ApplyMedicine();
 		}
 
 		private void cbbx_medicine_name_DropDown(object sender, EventArgs e)
 		{
+			if (cbbx_medicine_name.Items.Count == 0)
+			{
+				ListMedicines();
+			}
 		}
 
 		private void cbbx_medicine_name_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// 一覧を開いている間の選択は閉じたとき (DropDownClosed) に反映する
+			if (!cbbx_medicine_name.DroppedDown)
+			{
+				ApplyMedicine();
+			}
 		}
 
 		private void cbbx_medicine_name_Leave(object sender, EventArgs e)
@@ -572,6 +585,55 @@ namespace EvviZo
 			nomi_name = cbbx_medicine_name.Text.Trim();
 			nomi_date_next = tbx_next_date.Text.Trim();
 			return true;
+		}
+
+		// The flea master's rows listed in the medicine box.
+		private DataTable m_medicines;
+
+		/// <summary>
+		/// Lists the medicines of the flea master (MST_NOMI) in the medicine box, in their order; the
+		/// box's index maps to the master row.
+		/// </summary>
+		private void ListMedicines()
+		{
+			DataTable medicines = new DataTable();
+			try
+			{
+				using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + w.ac.MST_NOMI + " ORDER BY sort_no", w.ac.tsd))
+				{
+					adapter.Fill(medicines);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			m_medicines = medicines;
+			m_id_map.Clear();
+			cbbx_medicine_name.Items.Clear();
+			for (int i = 0; i < medicines.Rows.Count; i++)
+			{
+				m_id_map[cbbx_medicine_name.Items.Add(Conversions.ToString(medicines.Rows[i]["nomi_name"]))] = i;
+			}
+		}
+
+		/// <summary>
+		/// The medicine chosen from the list gives the next date: its months of effect (tekiyou) after
+		/// the flea date.
+		/// </summary>
+		private void ApplyMedicine()
+		{
+			int index;
+			if (!m_id_map.TryGetValue(cbbx_medicine_name.SelectedIndex, out index))
+			{
+				return;
+			}
+			object months = m_medicines.Rows[index]["tekiyou"];
+			if (Information.IsNumeric(months))
+			{
+				JumpNextDate(Conversions.ToInteger(months));
+			}
 		}
 	}
 }

@@ -508,6 +508,8 @@ namespace EvviZo
 			this.cbbx_vacchk_score3.Location = new System.Drawing.Point(430, 918);
 			this.cbbx_vacchk_score3.Name = "cbbx_vacchk_score3";
 			this.cbbx_vacchk_score3.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacchk_score3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.cbbx_vacchk_score3.Items.AddRange(new object[] { "0", "1", "2", "3", "4", "5", "6" });
 			this.cbbx_vacchk_score3.TabIndex = 57;
 			//
 			// cbbx_vacchk_score2
@@ -515,6 +517,8 @@ namespace EvviZo
 			this.cbbx_vacchk_score2.Location = new System.Drawing.Point(596, 918);
 			this.cbbx_vacchk_score2.Name = "cbbx_vacchk_score2";
 			this.cbbx_vacchk_score2.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacchk_score2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.cbbx_vacchk_score2.Items.AddRange(new object[] { "0", "1", "2", "3", "4", "5", "6" });
 			this.cbbx_vacchk_score2.TabIndex = 58;
 			//
 			// cbbx_vacchk_score1
@@ -522,6 +526,8 @@ namespace EvviZo
 			this.cbbx_vacchk_score1.Location = new System.Drawing.Point(12, 1044);
 			this.cbbx_vacchk_score1.Name = "cbbx_vacchk_score1";
 			this.cbbx_vacchk_score1.Size = new System.Drawing.Size(160, 23);
+			this.cbbx_vacchk_score1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.cbbx_vacchk_score1.Items.AddRange(new object[] { "0", "1", "2", "3", "4", "5", "6" });
 			this.cbbx_vacchk_score1.TabIndex = 59;
 			//
 			// Label22
@@ -633,6 +639,7 @@ namespace EvviZo
 			//
 			this.rbtn_vacchk.Location = new System.Drawing.Point(324, 1431);
 			this.rbtn_vacchk.Name = "rbtn_vacchk";
+			this.rbtn_vacchk.Text = "抗体価チェック";
 			this.rbtn_vacchk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_vacchk.TabIndex = 78;
 			this.rbtn_vacchk.UseVisualStyleBackColor = true;
@@ -641,6 +648,7 @@ namespace EvviZo
 			//
 			this.rbtn_abt.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_abt.Name = "rbtn_abt";
+			this.rbtn_abt.Text = "抗体検査";
 			this.rbtn_abt.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_abt.TabIndex = 79;
 			this.rbtn_abt.UseVisualStyleBackColor = true;
@@ -932,34 +940,54 @@ namespace EvviZo
 
 		private void cbbx_vactype_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// 種類を変えたら、ワクチンの一覧はその種類のもので作り直す
+			cbbx_vacname.Items.Clear();
+			_iTable = null;
 		}
 
 		private void cbbx_vacname_KeyDown(object sender, KeyEventArgs e)
 		{
+			if (e.KeyCode == Keys.Enter)
+			{
+				SelectNextControl(cbbx_vacname, true, true, true, true);
+			}
 		}
 
 		private void cbbx_vacname_TextChanged(object sender, EventArgs e)
 		{
+			HandleDialogEvent(sender, e);
 		}
 
 		private void cbbx_vacname_DropDownClosed(object sender, EventArgs e)
 		{
+			ApplyVaccine();
 		}
 
 		private void cbbx_vacname_DropDown(object sender, EventArgs e)
 		{
+			if (cbbx_vacname.Items.Count == 0)
+			{
+				ListVaccines();
+			}
 		}
 
 		private void cbbx_vacname_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// 一覧を開いている間の選択は閉じたとき (DropDownClosed) に反映する
+			if (!cbbx_vacname.DroppedDown)
+			{
+				ApplyVaccine();
+			}
 		}
 
 		private void cbbx_vacname_Leave(object sender, EventArgs e)
 		{
+			cbbx_vacname.Text = cbbx_vacname.Text.Trim();
 		}
 
 		private void cbbx_vacname_Enter(object sender, EventArgs e)
 		{
+			cbbx_vacname.SelectAll();
 		}
 
 		private void btn_add_Click(object sender, EventArgs e)
@@ -974,10 +1002,12 @@ namespace EvviZo
 
 		private void tbx_vacdate_next_Leave(object sender, EventArgs e)
 		{
+			LeaveNextDate(tbx_vacdate_next, m_vacdate_next_entered);
 		}
 
 		private void tbx_vacdate_next_Enter(object sender, EventArgs e)
 		{
+			m_vacdate_next_entered = tbx_vacdate_next.Text;
 		}
 
 		private void btn_edit_Click(object sender, EventArgs e)
@@ -1061,10 +1091,12 @@ namespace EvviZo
 
 		private void tbx_vacchk_date_next_Leave(object sender, EventArgs e)
 		{
+			LeaveNextDate(tbx_vacchk_date_next, m_vacchk_date_next_entered);
 		}
 
 		private void tbx_vacchk_date_next_Enter(object sender, EventArgs e)
 		{
+			m_vacchk_date_next_entered = tbx_vacchk_date_next.Text;
 		}
 
 		private void pkscal_vacchk_DateChanged(object sender, EventArgs e)
@@ -1074,26 +1106,53 @@ namespace EvviZo
 
 		private void cbbx_vacchk_score3_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ShowVacChkResult(cbbx_vacchk_score3, lbl_vacchk_result3, lbl_vacchk_name3);
 		}
 
 		private void cbbx_vacchk_score2_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ShowVacChkResult(cbbx_vacchk_score2, lbl_vacchk_result2, lbl_vacchk_name2);
 		}
 
 		private void cbbx_vacchk_score1_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			ShowVacChkResult(cbbx_vacchk_score1, lbl_vacchk_result1, lbl_vacchk_name1);
 		}
 
 		private void rbtn_vacchk_CheckedChanged(object sender, EventArgs e)
 		{
+			// 抗体価チェック (スコア) と抗体検査 (値) はどちらか一方: 別の枠にあるので互いに外す
+			if (rbtn_vacchk.Checked)
+			{
+				rbtn_abt.Checked = false;
+			}
+			pnl_vacchk_result.Enabled = rbtn_vacchk.Checked;
+			HandleDialogEvent(sender, e);
 		}
 
 		private void rbtn_abt_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_abt.Checked)
+			{
+				rbtn_vacchk.Checked = false;
+			}
+			pnl_abt_result.Enabled = rbtn_abt.Checked;
+			HandleDialogEvent(sender, e);
 		}
 
 		private void tbx_abt_result_val_TextChanged(object sender, EventArgs e)
 		{
+			// 値を変えたら、その判定を出し直す (空なら判定なし)
+			TextBox box = (TextBox)sender;
+			Label result = box == tbx_abt_result_val1 ? lbl_abt_result1 : (box == tbx_abt_result_val2 ? lbl_abt_result2 : lbl_abt_result3);
+			int stage = box == tbx_abt_result_val1 ? 1 : (box == tbx_abt_result_val2 ? 2 : 3);
+			if (_kLessFromDt == null || !Information.IsNumeric(box.Text))
+			{
+				result.Text = "";
+				result.BackColor = Color.Transparent;
+				return;
+			}
+			SetScoreResultLabel(stage, box.Text, result);
 		}
 
 		private void lbl_jump_2year_Click(object sender, EventArgs e)
@@ -1118,6 +1177,7 @@ namespace EvviZo
 			m_consult_date = consult_date;
 			m_param_flag = list_mode;
 			vac_date = Information.IsDate(consult_date) ? Conversions.ToDate(consult_date).ToString("yyyy/MM/dd") : DateAndTime.Today.ToString("yyyy/MM/dd");
+			m_can_add = can_add;
 			btn_add.Enabled = can_add;
 		}
 
@@ -1179,12 +1239,13 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// The add and edit buttons work only with a valid day.
+		/// The add and edit buttons work only with a valid day and a vaccine; add only where the karte
+		/// allows it.
 		/// </summary>
 		private void UpdateDialogState()
 		{
-			bool ok = Information.IsDate(lbl_vac_date.Text) || Information.IsDate(lbl_vacchk_date.Text);
-			btn_add.Enabled = btn_add.Enabled && ok;
+			bool ok = (Information.IsDate(lbl_vac_date.Text) || Information.IsDate(lbl_vacchk_date.Text)) && cbbx_vacname.Text.Trim().Length > 0;
+			btn_add.Enabled = m_can_add && ok;
 			btn_edit.Enabled = ok;
 		}
 
@@ -1219,6 +1280,123 @@ namespace EvviZo
 			vac_lotno2 = tbx_lotno2.Text;
 			vac_no2 = tbx_no2.Text;
 			return true;
+		}
+
+		// Whether the karte lets this dialog add a record (the constructor's can_add).
+		private bool m_can_add = true;
+
+		// The next dates as they were before the user typed in their boxes.
+		private string m_vacdate_next_entered = "";
+		private string m_vacchk_date_next_entered = "";
+
+		/// <summary>
+		/// Lists the vaccines in use of the vaccine master (MST_VACCINE) in the vaccine box, those of the
+		/// kind chosen (its place in the kind list, 1 or 2) when one is.
+		/// </summary>
+		private void ListVaccines()
+		{
+			DataTable vaccines = new DataTable();
+			try
+			{
+				using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.MST_VACCINE + " WHERE use_flg = 1" + (cbbx_vactype.SelectedIndex >= 0 ? " AND vactype = @vactype" : "") + " ORDER BY sort_no", global::w.ac.tsd))
+				{
+					adapter.SelectCommand.Parameters.AddWithValue("@vactype", cbbx_vactype.SelectedIndex + 1);
+					adapter.Fill(vaccines);
+				}
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			_iTable = vaccines;
+			cbbx_vacname.Items.Clear();
+			foreach (System.Data.DataRow row in vaccines.Rows)
+			{
+				cbbx_vacname.Items.Add(Conversions.ToString(row["vaccine_name"]));
+			}
+		}
+
+		/// <summary>
+		/// The vaccine chosen from the list gives the next date: its period after the day, counted in
+		/// its unit (years, weeks, days, else months).
+		/// </summary>
+		private void ApplyVaccine()
+		{
+			if (_iTable == null || cbbx_vacname.SelectedIndex < 0 || cbbx_vacname.SelectedIndex >= _iTable.Rows.Count)
+			{
+				return;
+			}
+			System.Data.DataRow row = _iTable.Rows[cbbx_vacname.SelectedIndex];
+			if (!Information.IsNumeric(row["period"]))
+			{
+				return;
+			}
+			int period = Conversions.ToInteger(row["period"]);
+			string unit = Information.IsDBNull(row["period_unit"]) ? "" : Conversions.ToString(row["period_unit"]);
+			if (unit.Contains("年") || unit.ToUpper().StartsWith("Y"))
+			{
+				JumpNextDate(lbl_vac_date, tbx_vacdate_next, period * 12, 0);
+			}
+			else if (unit.Contains("週") || unit.ToUpper().StartsWith("W"))
+			{
+				JumpNextDate(lbl_vac_date, tbx_vacdate_next, 0, period * 7);
+			}
+			else if (unit.Contains("日") || unit.ToUpper().StartsWith("D"))
+			{
+				JumpNextDate(lbl_vac_date, tbx_vacdate_next, 0, period);
+			}
+			else
+			{
+				JumpNextDate(lbl_vac_date, tbx_vacdate_next, period, 0);
+			}
+		}
+
+		/// <summary>
+		/// A next date typed by hand: a text that is no date goes back to what the box held before,
+		/// a date is written as yyyy/MM/dd, an empty box stays empty.
+		/// </summary>
+		private void LeaveNextDate(TextBox next, string entered)
+		{
+			string text = next.Text.Trim();
+			if (text.Length == 0)
+			{
+				next.Text = "";
+			}
+			else if (Information.IsDate(text))
+			{
+				next.Text = Conversions.ToDate(text).ToString("yyyy/MM/dd");
+			}
+			else
+			{
+				next.Text = entered;
+			}
+		}
+
+		/// <summary>
+		/// The result of one antibody check item: its score (0-6, the place in the score list) and the
+		/// item's name, looked up in the check's result table (read as the karte reads it).
+		/// </summary>
+		private void ShowVacChkResult(ComboBox score, System.Windows.Forms.Label result, System.Windows.Forms.Label name)
+		{
+			if (_jVacTable == null)
+			{
+				DataTable table = new DataTable();
+				try
+				{
+					using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.we + (string)global::g.kk.yqa(), global::w.ac.tsd))
+					{
+						adapter.Fill(table);
+					}
+				}
+				catch (Exception ex)
+				{
+					MessageBox.Show(ex.Message);
+					return;
+				}
+				_jVacTable = table;
+			}
+			SetVacTableResultLabel(score.SelectedIndex, result, name.Text);
 		}
 	}
 }

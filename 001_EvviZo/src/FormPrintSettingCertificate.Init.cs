@@ -131,6 +131,7 @@ namespace EvviZo
 			this.pnl_print = new Panel();
 			this.btn_preview = new Button();
 			this.Timer1 = new Timer(this.components);
+			this.Timer1.Tick += new System.EventHandler(this.ShowProgress);
 			this.cbx_print_ky_clinic = new CheckBox();
 			this.cbx_print_ky_deputy = new CheckBox();
 			this.cbx_print_ky_cust = new CheckBox();
@@ -208,16 +209,19 @@ namespace EvviZo
 			//
 			this.TabControl1.Location = new System.Drawing.Point(12, 46);
 			this.TabControl1.Name = "TabControl1";
+			this.TabControl1.Selecting += new System.Windows.Forms.TabControlCancelEventHandler(this.CancelTabSelecting);
 			this.TabControl1.Size = new System.Drawing.Size(780, 300);
 			this.TabControl1.TabIndex = 2;
 			//
 			// TabPage1
 			//
 			this.TabPage1.Name = "TabPage1";
+			this.TabPage1.Text = "ワクチン";
 			//
 			// TabPage2
 			//
 			this.TabPage2.Name = "TabPage2";
+			this.TabPage2.Text = "フィラリア";
 			//
 			// pnl_va
 			//
@@ -228,14 +232,17 @@ namespace EvviZo
 			// TabPage3
 			//
 			this.TabPage3.Name = "TabPage3";
+			this.TabPage3.Text = "狂犬病";
 			//
 			// TabPage4
 			//
 			this.TabPage4.Name = "TabPage4";
+			this.TabPage4.Text = "フィラリア検査";
 			//
 			// TabPage5
 			//
 			this.TabPage5.Name = "TabPage5";
+			this.TabPage5.Text = "猫の検査";
 			//
 			// pnl_nk
 			//
@@ -271,16 +278,18 @@ namespace EvviZo
 			//
 			// rbtn_attending_va
 			//
-			this.rbtn_attending_va.Location = new System.Drawing.Point(590, 478);
+			this.rbtn_attending_va.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_attending_va.Name = "rbtn_attending_va";
+			this.rbtn_attending_va.Text = "担当医";
 			this.rbtn_attending_va.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_va.TabIndex = 14;
 			this.rbtn_attending_va.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director_va
 			//
-			this.rbtn_director_va.Location = new System.Drawing.Point(12, 604);
+			this.rbtn_director_va.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director_va.Name = "rbtn_director_va";
+			this.rbtn_director_va.Text = "院長";
 			this.rbtn_director_va.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_va.TabIndex = 15;
 			this.rbtn_director_va.UseVisualStyleBackColor = true;
@@ -305,6 +314,7 @@ namespace EvviZo
 			//
 			this.cbx_comment_fk.Location = new System.Drawing.Point(6, 18);
 			this.cbx_comment_fk.Name = "cbx_comment_fk";
+			this.cbx_comment_fk.Text = "コメント";
 			this.cbx_comment_fk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_comment_fk.TabIndex = 18;
 			this.cbx_comment_fk.UseVisualStyleBackColor = true;
@@ -313,6 +323,7 @@ namespace EvviZo
 			//
 			this.cbx_comment_nk.Location = new System.Drawing.Point(6, 18);
 			this.cbx_comment_nk.Name = "cbx_comment_nk";
+			this.cbx_comment_nk.Text = "コメント";
 			this.cbx_comment_nk.Size = new System.Drawing.Size(120, 20);
 			this.cbx_comment_nk.TabIndex = 19;
 			this.cbx_comment_nk.UseVisualStyleBackColor = true;
@@ -332,16 +343,18 @@ namespace EvviZo
 			//
 			// rbtn_attending_fi
 			//
-			this.rbtn_attending_fi.Location = new System.Drawing.Point(12, 730);
+			this.rbtn_attending_fi.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_attending_fi.Name = "rbtn_attending_fi";
+			this.rbtn_attending_fi.Text = "担当医";
 			this.rbtn_attending_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_fi.TabIndex = 22;
 			this.rbtn_attending_fi.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director_fi
 			//
-			this.rbtn_director_fi.Location = new System.Drawing.Point(138, 730);
+			this.rbtn_director_fi.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director_fi.Name = "rbtn_director_fi";
+			this.rbtn_director_fi.Text = "院長";
 			this.rbtn_director_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_fi.TabIndex = 23;
 			this.rbtn_director_fi.UseVisualStyleBackColor = true;
@@ -368,16 +381,18 @@ namespace EvviZo
 			//
 			// rbtn_attending_ky
 			//
-			this.rbtn_attending_ky.Location = new System.Drawing.Point(596, 759);
+			this.rbtn_attending_ky.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_attending_ky.Name = "rbtn_attending_ky";
+			this.rbtn_attending_ky.Text = "担当医";
 			this.rbtn_attending_ky.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_ky.TabIndex = 27;
 			this.rbtn_attending_ky.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director_ky
 			//
-			this.rbtn_director_ky.Location = new System.Drawing.Point(12, 885);
+			this.rbtn_director_ky.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director_ky.Name = "rbtn_director_ky";
+			this.rbtn_director_ky.Text = "院長";
 			this.rbtn_director_ky.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_ky.TabIndex = 28;
 			this.rbtn_director_ky.UseVisualStyleBackColor = true;
@@ -398,16 +413,18 @@ namespace EvviZo
 			//
 			// rbtn_attending_nk
 			//
-			this.rbtn_attending_nk.Location = new System.Drawing.Point(510, 885);
+			this.rbtn_attending_nk.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_attending_nk.Name = "rbtn_attending_nk";
+			this.rbtn_attending_nk.Text = "担当医";
 			this.rbtn_attending_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_nk.TabIndex = 31;
 			this.rbtn_attending_nk.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director_nk
 			//
-			this.rbtn_director_nk.Location = new System.Drawing.Point(636, 885);
+			this.rbtn_director_nk.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director_nk.Name = "rbtn_director_nk";
+			this.rbtn_director_nk.Text = "院長";
 			this.rbtn_director_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_nk.TabIndex = 32;
 			this.rbtn_director_nk.UseVisualStyleBackColor = true;
@@ -428,16 +445,18 @@ namespace EvviZo
 			//
 			// rbtn_attending_fk
 			//
-			this.rbtn_attending_fk.Location = new System.Drawing.Point(384, 1011);
+			this.rbtn_attending_fk.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_attending_fk.Name = "rbtn_attending_fk";
+			this.rbtn_attending_fk.Text = "担当医";
 			this.rbtn_attending_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_attending_fk.TabIndex = 35;
 			this.rbtn_attending_fk.UseVisualStyleBackColor = true;
 			//
 			// rbtn_director_fk
 			//
-			this.rbtn_director_fk.Location = new System.Drawing.Point(510, 1011);
+			this.rbtn_director_fk.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_director_fk.Name = "rbtn_director_fk";
+			this.rbtn_director_fk.Text = "院長";
 			this.rbtn_director_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_director_fk.TabIndex = 36;
 			this.rbtn_director_fk.UseVisualStyleBackColor = true;
@@ -458,7 +477,7 @@ namespace EvviZo
 			//
 			// rbtn_1month
 			//
-			this.rbtn_1month.Location = new System.Drawing.Point(218, 1137);
+			this.rbtn_1month.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_1month.Name = "rbtn_1month";
 			this.rbtn_1month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_1month.TabIndex = 39;
@@ -466,7 +485,7 @@ namespace EvviZo
 			//
 			// rbtn_12month
 			//
-			this.rbtn_12month.Location = new System.Drawing.Point(344, 1137);
+			this.rbtn_12month.Location = new System.Drawing.Point(6, 66);
 			this.rbtn_12month.Name = "rbtn_12month";
 			this.rbtn_12month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_12month.TabIndex = 40;
@@ -474,7 +493,7 @@ namespace EvviZo
 			//
 			// rbtn_6month
 			//
-			this.rbtn_6month.Location = new System.Drawing.Point(470, 1137);
+			this.rbtn_6month.Location = new System.Drawing.Point(6, 42);
 			this.rbtn_6month.Name = "rbtn_6month";
 			this.rbtn_6month.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_6month.TabIndex = 41;
@@ -541,9 +560,9 @@ namespace EvviZo
 			//
 			// pnl_ky_number
 			//
-			this.pnl_ky_number.Location = new System.Drawing.Point(6, 18);
+			this.pnl_ky_number.Location = new System.Drawing.Point(6, 42);
 			this.pnl_ky_number.Name = "pnl_ky_number";
-			this.pnl_ky_number.Size = new System.Drawing.Size(372, 122);
+			this.pnl_ky_number.Size = new System.Drawing.Size(372, 100);
 			//
 			// tbx_ky_number
 			//
@@ -592,8 +611,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_age_va
 			//
-			this.rbtn_pet_age_va.Location = new System.Drawing.Point(390, 1369);
+			this.rbtn_pet_age_va.Location = new System.Drawing.Point(110, 18);
 			this.rbtn_pet_age_va.Name = "rbtn_pet_age_va";
+			this.rbtn_pet_age_va.Text = "年齢";
 			this.rbtn_pet_age_va.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_va.TabIndex = 58;
 			this.rbtn_pet_age_va.UseVisualStyleBackColor = true;
@@ -614,8 +634,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_va
 			//
-			this.rbtn_pet_birth_va.Location = new System.Drawing.Point(642, 1369);
+			this.rbtn_pet_birth_va.Location = new System.Drawing.Point(236, 18);
 			this.rbtn_pet_birth_va.Name = "rbtn_pet_birth_va";
+			this.rbtn_pet_birth_va.Text = "生年月日";
 			this.rbtn_pet_birth_va.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_va.TabIndex = 61;
 			this.rbtn_pet_birth_va.UseVisualStyleBackColor = true;
@@ -629,8 +650,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_age_fi
 			//
-			this.rbtn_pet_age_fi.Location = new System.Drawing.Point(390, 1419);
+			this.rbtn_pet_age_fi.Location = new System.Drawing.Point(110, 18);
 			this.rbtn_pet_age_fi.Name = "rbtn_pet_age_fi";
+			this.rbtn_pet_age_fi.Text = "年齢";
 			this.rbtn_pet_age_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_fi.TabIndex = 63;
 			this.rbtn_pet_age_fi.UseVisualStyleBackColor = true;
@@ -651,8 +673,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_fi
 			//
-			this.rbtn_pet_birth_fi.Location = new System.Drawing.Point(642, 1419);
+			this.rbtn_pet_birth_fi.Location = new System.Drawing.Point(236, 18);
 			this.rbtn_pet_birth_fi.Name = "rbtn_pet_birth_fi";
+			this.rbtn_pet_birth_fi.Text = "生年月日";
 			this.rbtn_pet_birth_fi.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_fi.TabIndex = 66;
 			this.rbtn_pet_birth_fi.UseVisualStyleBackColor = true;
@@ -666,8 +689,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_age_fk
 			//
-			this.rbtn_pet_age_fk.Location = new System.Drawing.Point(390, 1469);
+			this.rbtn_pet_age_fk.Location = new System.Drawing.Point(110, 18);
 			this.rbtn_pet_age_fk.Name = "rbtn_pet_age_fk";
+			this.rbtn_pet_age_fk.Text = "年齢";
 			this.rbtn_pet_age_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_fk.TabIndex = 68;
 			this.rbtn_pet_age_fk.UseVisualStyleBackColor = true;
@@ -688,8 +712,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_fk
 			//
-			this.rbtn_pet_birth_fk.Location = new System.Drawing.Point(642, 1469);
+			this.rbtn_pet_birth_fk.Location = new System.Drawing.Point(236, 18);
 			this.rbtn_pet_birth_fk.Name = "rbtn_pet_birth_fk";
+			this.rbtn_pet_birth_fk.Text = "生年月日";
 			this.rbtn_pet_birth_fk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_fk.TabIndex = 71;
 			this.rbtn_pet_birth_fk.UseVisualStyleBackColor = true;
@@ -703,8 +728,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_age_nk
 			//
-			this.rbtn_pet_age_nk.Location = new System.Drawing.Point(390, 1519);
+			this.rbtn_pet_age_nk.Location = new System.Drawing.Point(110, 18);
 			this.rbtn_pet_age_nk.Name = "rbtn_pet_age_nk";
+			this.rbtn_pet_age_nk.Text = "年齢";
 			this.rbtn_pet_age_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_age_nk.TabIndex = 73;
 			this.rbtn_pet_age_nk.UseVisualStyleBackColor = true;
@@ -725,8 +751,9 @@ namespace EvviZo
 			//
 			// rbtn_pet_birth_nk
 			//
-			this.rbtn_pet_birth_nk.Location = new System.Drawing.Point(642, 1519);
+			this.rbtn_pet_birth_nk.Location = new System.Drawing.Point(236, 18);
 			this.rbtn_pet_birth_nk.Name = "rbtn_pet_birth_nk";
+			this.rbtn_pet_birth_nk.Text = "生年月日";
 			this.rbtn_pet_birth_nk.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_pet_birth_nk.TabIndex = 76;
 			this.rbtn_pet_birth_nk.UseVisualStyleBackColor = true;
@@ -786,6 +813,7 @@ namespace EvviZo
 			//
 			this.cbx_disp_owner.Location = new System.Drawing.Point(390, 1569);
 			this.cbx_disp_owner.Name = "cbx_disp_owner";
+			this.cbx_disp_owner.Text = "飼い主を表示";
 			this.cbx_disp_owner.Size = new System.Drawing.Size(120, 20);
 			this.cbx_disp_owner.TabIndex = 84;
 			this.cbx_disp_owner.UseVisualStyleBackColor = true;
@@ -886,6 +914,7 @@ namespace EvviZo
 			//
 			this.btn_prt_setting.Location = new System.Drawing.Point(6, 18);
 			this.btn_prt_setting.Name = "btn_prt_setting";
+			this.btn_prt_setting.Text = "設定";
 			this.btn_prt_setting.Size = new System.Drawing.Size(88, 28);
 			this.btn_prt_setting.TabIndex = 100;
 			this.btn_prt_setting.UseVisualStyleBackColor = true;
@@ -986,31 +1015,34 @@ namespace EvviZo
 			//
 			// gbx_ky_number
 			//
-			this.gbx_ky_number.Location = new System.Drawing.Point(110, 45);
+			this.gbx_ky_number.Location = new System.Drawing.Point(390, 1369);
 			this.gbx_ky_number.Name = "gbx_ky_number";
-			this.gbx_ky_number.Size = new System.Drawing.Size(372, 47);
+			this.gbx_ky_number.Size = new System.Drawing.Size(384, 150);
 			this.gbx_ky_number.TabStop = false;
 			//
 			// rbtn_ky_number_none
 			//
-			this.rbtn_ky_number_none.Location = new System.Drawing.Point(6, 72);
+			this.rbtn_ky_number_none.Location = new System.Drawing.Point(6, 18);
 			this.rbtn_ky_number_none.Name = "rbtn_ky_number_none";
+			this.rbtn_ky_number_none.Text = "印字しない";
 			this.rbtn_ky_number_none.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ky_number_none.TabIndex = 116;
 			this.rbtn_ky_number_none.UseVisualStyleBackColor = true;
 			//
 			// rbtn_ky_number_inject
 			//
-			this.rbtn_ky_number_inject.Location = new System.Drawing.Point(130, 72);
+			this.rbtn_ky_number_inject.Location = new System.Drawing.Point(130, 18);
 			this.rbtn_ky_number_inject.Name = "rbtn_ky_number_inject";
+			this.rbtn_ky_number_inject.Text = "注射番号";
 			this.rbtn_ky_number_inject.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ky_number_inject.TabIndex = 117;
 			this.rbtn_ky_number_inject.UseVisualStyleBackColor = true;
 			//
 			// rbtn_ky_number_serial
 			//
-			this.rbtn_ky_number_serial.Location = new System.Drawing.Point(6, 96);
+			this.rbtn_ky_number_serial.Location = new System.Drawing.Point(254, 18);
 			this.rbtn_ky_number_serial.Name = "rbtn_ky_number_serial";
+			this.rbtn_ky_number_serial.Text = "連番";
 			this.rbtn_ky_number_serial.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_ky_number_serial.TabIndex = 118;
 			this.rbtn_ky_number_serial.UseVisualStyleBackColor = true;
@@ -1047,6 +1079,7 @@ namespace EvviZo
 			//
 			this.cbx_comment_va_abt.Location = new System.Drawing.Point(170, 18);
 			this.cbx_comment_va_abt.Name = "cbx_comment_va_abt";
+			this.cbx_comment_va_abt.Text = "コメント";
 			this.cbx_comment_va_abt.Size = new System.Drawing.Size(120, 20);
 			this.cbx_comment_va_abt.TabIndex = 123;
 			this.cbx_comment_va_abt.UseVisualStyleBackColor = true;
@@ -1133,10 +1166,10 @@ namespace EvviZo
 			this.pnl_print_ky_deputy.Controls.Add(this.cbx_print_ky_deputy);
 			this.pnl_print.Controls.Add(this.cbx_print_ky_cust);
 			this.pnl_ky.Controls.Add(this.pnl_ky_co_hc);
-			this.pnl_ky_number.Controls.Add(this.gbx_ky_number);
-			this.pnl_ky_number.Controls.Add(this.rbtn_ky_number_none);
-			this.pnl_ky_number.Controls.Add(this.rbtn_ky_number_inject);
-			this.pnl_ky_number.Controls.Add(this.rbtn_ky_number_serial);
+			this.Controls.Add(this.gbx_ky_number);
+			this.gbx_ky_number.Controls.Add(this.rbtn_ky_number_none);
+			this.gbx_ky_number.Controls.Add(this.rbtn_ky_number_inject);
+			this.gbx_ky_number.Controls.Add(this.rbtn_ky_number_serial);
 			this.pnl_ky.Controls.Add(this.btn_ky_print_deputy_setting);
 			this.pnl_ky.Controls.Add(this.cbbx_ky_print_deputy_setting);
 			this.pnl_print.Controls.Add(this.pnl_print_ky_deputy);
@@ -1176,21 +1209,21 @@ namespace EvviZo
 			this.Controls.Add(this.gbx_owner);
 			this.Controls.Add(this.cbx_disp_owner);
 			this.Controls.Add(this.pnl_comment_fk);
-			this.Controls.Add(this.rbtn_pet_birth_nk);
+			this.gbx_pet_nk.Controls.Add(this.rbtn_pet_birth_nk);
 			this.Controls.Add(this.cbx_pet_chan_nk);
-			this.Controls.Add(this.rbtn_pet_age_nk);
+			this.gbx_pet_nk.Controls.Add(this.rbtn_pet_age_nk);
 			this.Controls.Add(this.gbx_pet_nk);
-			this.Controls.Add(this.rbtn_pet_birth_fk);
+			this.gbx_pet_fk.Controls.Add(this.rbtn_pet_birth_fk);
 			this.Controls.Add(this.cbx_pet_chan_fk);
-			this.Controls.Add(this.rbtn_pet_age_fk);
+			this.gbx_pet_fk.Controls.Add(this.rbtn_pet_age_fk);
 			this.Controls.Add(this.gbx_pet_fk);
-			this.Controls.Add(this.rbtn_pet_birth_fi);
+			this.gbx_pet_fi.Controls.Add(this.rbtn_pet_birth_fi);
 			this.Controls.Add(this.cbx_pet_chan_fi);
-			this.Controls.Add(this.rbtn_pet_age_fi);
+			this.gbx_pet_fi.Controls.Add(this.rbtn_pet_age_fi);
 			this.Controls.Add(this.gbx_pet_fi);
-			this.Controls.Add(this.rbtn_pet_birth_va);
+			this.gbx_pet_va.Controls.Add(this.rbtn_pet_birth_va);
 			this.Controls.Add(this.cbx_pet_chan_va);
-			this.Controls.Add(this.rbtn_pet_age_va);
+			this.gbx_pet_va.Controls.Add(this.rbtn_pet_age_va);
 			this.Controls.Add(this.gbx_pet_va);
 			this.Controls.Add(this.Label4);
 			this.Controls.Add(this.cbbx_co_hc);
@@ -1201,32 +1234,32 @@ namespace EvviZo
 			this.Controls.Add(this.cbx_job_title_fi);
 			this.Controls.Add(this.cbx_job_title_va);
 			this.Controls.Add(this.pnl_comment_nk);
-			this.Controls.Add(this.rbtn_6month);
-			this.Controls.Add(this.rbtn_12month);
-			this.Controls.Add(this.rbtn_1month);
+			this.gbx_interval.Controls.Add(this.rbtn_6month);
+			this.gbx_interval.Controls.Add(this.rbtn_12month);
+			this.gbx_interval.Controls.Add(this.rbtn_1month);
 			this.Controls.Add(this.gbx_interval);
 			this.Controls.Add(this.cbbx_repname_fk);
-			this.Controls.Add(this.rbtn_director_fk);
-			this.Controls.Add(this.rbtn_attending_fk);
+			this.gbx_rep_fk.Controls.Add(this.rbtn_director_fk);
+			this.gbx_rep_fk.Controls.Add(this.rbtn_attending_fk);
 			this.Controls.Add(this.gbx_rep_fk);
 			this.Controls.Add(this.cbbx_repname_nk);
-			this.Controls.Add(this.rbtn_director_nk);
-			this.Controls.Add(this.rbtn_attending_nk);
+			this.gbx_rep_nk.Controls.Add(this.rbtn_director_nk);
+			this.gbx_rep_nk.Controls.Add(this.rbtn_attending_nk);
 			this.Controls.Add(this.gbx_rep_nk);
 			this.Controls.Add(this.cbbx_repname_ky);
-			this.Controls.Add(this.rbtn_director_ky);
-			this.Controls.Add(this.rbtn_attending_ky);
+			this.gbx_rep_ky.Controls.Add(this.rbtn_director_ky);
+			this.gbx_rep_ky.Controls.Add(this.rbtn_attending_ky);
 			this.Controls.Add(this.gbx_rep_ky);
 			this.Controls.Add(this.pnl_ky);
 			this.Controls.Add(this.cbbx_repname_fi);
-			this.Controls.Add(this.rbtn_director_fi);
-			this.Controls.Add(this.rbtn_attending_fi);
+			this.gbx_rep_fi.Controls.Add(this.rbtn_director_fi);
+			this.gbx_rep_fi.Controls.Add(this.rbtn_attending_fi);
 			this.Controls.Add(this.gbx_rep_fi);
 			this.Controls.Add(this.pnl_fi);
 			this.Controls.Add(this.cbx_injection_no_ky);
 			this.Controls.Add(this.cbx_license_no_ky);
-			this.Controls.Add(this.rbtn_director_va);
-			this.Controls.Add(this.rbtn_attending_va);
+			this.gbx_rep_va.Controls.Add(this.rbtn_director_va);
+			this.gbx_rep_va.Controls.Add(this.rbtn_attending_va);
 			this.Controls.Add(this.gbx_rep_va);
 			this.Controls.Add(this.cbbx_repname_va);
 			this.Controls.Add(this.pnl_fk);
@@ -1279,130 +1312,345 @@ namespace EvviZo
 
 		private void rbtn_pet_age_va_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_age_va.Checked)
+			{
+				SetAgeText(lbl_pet_va);
+			}
 		}
 
 		private void rbtn_pet_birth_va_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_birth_va.Checked)
+			{
+				SetBirthText(lbl_pet_va);
+			}
 		}
 
 		private void rbtn_pet_age_fi_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_age_fi.Checked)
+			{
+				SetAgeText(lbl_pet_fi);
+			}
 		}
 
 		private void rbtn_pet_birth_fi_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_birth_fi.Checked)
+			{
+				SetBirthText(lbl_pet_fi);
+			}
 		}
 
 		private void rbtn_pet_age_fk_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_age_fk.Checked)
+			{
+				SetAgeText(lbl_pet_fk);
+			}
 		}
 
 		private void rbtn_pet_birth_fk_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_birth_fk.Checked)
+			{
+				SetBirthText(lbl_pet_fk);
+			}
 		}
 
 		private void rbtn_pet_age_nk_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_age_nk.Checked)
+			{
+				SetAgeText(lbl_pet_nk);
+			}
 		}
 
 		private void rbtn_pet_birth_nk_CheckedChanged(object sender, EventArgs e)
 		{
+			if (rbtn_pet_birth_nk.Checked)
+			{
+				SetBirthText(lbl_pet_nk);
+			}
 		}
 
 		private void cbbx_comment_fk_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// 検査会社を選ぶと、そのコメントを入れる
+			tbx_comment_fk.Text = CommentOf(m_comments_fk, cbbx_comment_fk.SelectedIndex, "kensa_comment");
 		}
 
 		private void cbx_disp_owner_CheckedChanged(object sender, EventArgs e)
 		{
+			// 飼い主の名前・住所・電話を証明書に載せる
+			gbx_owner.Visible = cbx_disp_owner.Checked;
+			if (cbx_disp_owner.Checked && DrCustomer != null)
+			{
+				lbl_owner_name.Text = DrCustomer.x + " " + DrCustomer.mh;
+				lbl_owner_name_kana.Text = DrCustomer.g + " " + DrCustomer.c;
+				lbl_owner_addr.Text = DrCustomer.Q + DrCustomer.mi;
+				lbl_owner_tel.Text = DrCustomer.F;
+			}
 		}
 
 		private void btn_prt_setting_Click(object sender, EventArgs e)
 		{
+			// プリンター・用紙・向き・色・給紙を選ぶ
+			using (PrintDialog dialog = new PrintDialog())
+			{
+				if (printer_name.Length > 0)
+				{
+					dialog.PrinterSettings.PrinterName = printer_name;
+				}
+				if (dialog.ShowDialog(this) != DialogResult.OK)
+				{
+					return;
+				}
+				System.Drawing.Printing.PageSettings page = dialog.PrinterSettings.DefaultPageSettings;
+				printer_name = dialog.PrinterSettings.PrinterName;
+				paper_name = page.PaperSize.PaperName;
+				print_msource = page.PaperSource.SourceName;
+				print_landscape = page.Landscape ? (string)global::g.kk.abpn() : "0";
+				print_color = page.Color ? (string)global::g.kk.abpn() : "0";
+				ShowPrinter();
+			}
 		}
 
 		private void btn_preview_Click(object sender, EventArgs e)
 		{
+			// 証明書を選んだ設定で組み、プレビューを開く
+			Cursor = Cursors.WaitCursor;
+			progress_count = 0;
+			Timer1.Start();
+			m_frmpreview = new FormPrintPreview(new List<C1.C1Report.C1Report> { MakeCertificate() });
+			m_frmpreview.ShowDialog(this);
+			m_frmpreview = null;
+			m_frmpreview_Shown(this, EventArgs.Empty);
 		}
 
 		private void btn_next_Click(object sender, EventArgs e)
 		{
+			// 設定を保存し、証明書を選んだプリンターで印刷する (控えを付けるときは2部)
+			try
+			{
+				SavePrintSettings();
+				System.Drawing.Printing.PrintDocument document = MakeCertificate().Document;
+				if (printer_name.Length > 0)
+				{
+					document.PrinterSettings.PrinterName = printer_name;
+				}
+				document.DefaultPageSettings.Landscape = print_landscape == (string)global::g.kk.abpn();
+				document.PrinterSettings.Copies = (short)(PrintDupe() ? 2 : 1);
+				document.Print();
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+				return;
+			}
+			DialogResult = DialogResult.OK;
+			Close();
 		}
 
 		private void rbtn_ky_number_none_CheckedChanged(object sender, EventArgs e)
 		{
+			ShowKyNumber();
 		}
 
 		private void rbtn_ky_number_inject_CheckedChanged(object sender, EventArgs e)
 		{
+			ShowKyNumber();
 		}
 
 		private void rbtn_ky_number_serial_CheckedChanged(object sender, EventArgs e)
 		{
+			ShowKyNumber();
 		}
 
 		private void btn_ky_print_deputy_setting_Click(object sender, EventArgs e)
 		{
+			// 代診者の印刷: 一覧を開いて代診者を選ぶ
+			cbbx_ky_print_deputy_setting.Focus();
+			cbbx_ky_print_deputy_setting.DroppedDown = true;
 		}
 
 		private void cbbx_ky_print_deputy_setting_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			deputy_name = cbbx_ky_print_deputy_setting.Text;
+			cbx_print_ky_deputy.Checked = deputy_name.Length > 0;
 		}
 
 		private void cbx_comment_va_abt_CheckedChanged(object sender, EventArgs e)
 		{
+			cbbx_comment_va_abt.Enabled = cbx_comment_va_abt.Checked;
+			tbx_comment_va_abt.Enabled = cbx_comment_va_abt.Checked;
 		}
 
 		private void cbbx_comment_va_abt_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			tbx_comment_va_abt.Text = cbbx_comment_va_abt.Text;
 		}
 
 		private void cbx_ky_print_another_format_TextChanged(object sender, EventArgs e)
 		{
+			// 選んだ様式のファイルを示す
+			lbl_ky_print_another_format_msg.Text = ky_another_file_path.ContainsKey(cbx_ky_print_another_format.Text) ? Conversions.ToString(ky_another_file_path[cbx_ky_print_another_format.Text]) : "";
 		}
 
 		private void cbx_ky_print_another_format_CheckedChanged(object sender, EventArgs e)
 		{
+			btn_ky_print_another_format.Enabled = cbx_ky_print_another_format.Checked;
+			lbl_ky_print_another_format_msg.Visible = cbx_ky_print_another_format.Checked;
 		}
 
 		private void btn_ky_print_another_format_Click(object sender, EventArgs e)
 		{
+			// 別様式 (プログラムのフォルダーの PDF) の一覧から選ぶ
+			if (ky_another_formats.Count == 0)
+			{
+				string folder = Path.Combine(Application.StartupPath, INSTALLPATH);
+				if (Directory.Exists(folder))
+				{
+					foreach (string file in Directory.GetFiles(folder, "*.pdf"))
+					{
+						ky_another_formats.Add(Path.GetFileNameWithoutExtension(file));
+						ky_another_file_path[Path.GetFileNameWithoutExtension(file)] = file;
+					}
+				}
+			}
+			ContextMenuStrip menu = new ContextMenuStrip();
+			foreach (string format in ky_another_formats)
+			{
+				menu.Items.Add(format, null, (s, args) => cbx_ky_print_another_format.Text = ((ToolStripItem)s).Text);
+			}
+			menu.Show(btn_ky_print_another_format, 0, btn_ky_print_another_format.Height);
 		}
 
 		private void FormPrintSettingCertificate_Load(object sender, EventArgs e)
 		{
+			// 証明書の種類のタブを出し、各欄を既定にする。職員の一覧・保存した印刷設定・コメントの一覧は w.ac から読む
+			if (prefAprinttype >= 0 && prefAprinttype < TabControl1.TabCount)
+			{
+				TabControl1.Selecting -= CancelTabSelecting;
+				TabControl1.SelectedIndex = prefAprinttype;
+				TabControl1.Selecting += CancelTabSelecting;
+				Text = TabControl1.SelectedTab.Text;
+			}
+			cbx_comment_fk_CheckedChanged(cbx_comment_fk, EventArgs.Empty);
+			cbx_comment_nk_CheckedChanged(cbx_comment_nk, EventArgs.Empty);
+			cbx_comment_va_abt_CheckedChanged(cbx_comment_va_abt, EventArgs.Empty);
+			cbx_disp_owner_CheckedChanged(cbx_disp_owner, EventArgs.Empty);
+			cbx_ky_print_another_format_CheckedChanged(cbx_ky_print_another_format, EventArgs.Empty);
+			if (CanDelete)
+			{
+				rbtn_ky_number_inject.Checked = true;
+			}
+			else
+			{
+				rbtn_ky_number_none.Checked = true;
+			}
+			try
+			{
+				rbtn_pet_age_va.Checked = true;
+				rbtn_pet_age_fi.Checked = true;
+				rbtn_pet_age_fk.Checked = true;
+				rbtn_pet_age_nk.Checked = true;
+				rbtn_director_va.Checked = true;
+				rbtn_director_fi.Checked = true;
+				rbtn_director_ky.Checked = true;
+				rbtn_director_fk.Checked = true;
+				rbtn_director_nk.Checked = true;
+				SetRepNameItems(cbbx_ky_print_deputy_setting);
+				string key = global::w.ac.pm;
+				printer_name = global::w.e.x(key, global::w.ac.REG_NAME_PRINTERNAME, new System.Drawing.Printing.PrinterSettings().PrinterName);
+				paper_name = global::w.e.x(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
+				print_landscape = global::w.e.x(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
+				print_msource = global::w.e.x(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
+				print_color = global::w.e.x(key, global::w.ac.REG_NAME_COLOR, print_color);
+				ShowPrinter();
+				m_comments_fk = ListComments(cbbx_comment_fk, "SELECT * FROM " + global::w.ac.MST_PVNT_PRT_FILA_KENSA_CO + " ORDER BY disp_no", "kensa_name");
+				m_comments_nk = ListComments(cbbx_comment_nk, "SELECT * FROM " + global::w.ac.MST_PVNT_PRT_NEKO_KENSA_CO + " ORDER BY seq", "general_name");
+			}
+			catch (Exception ex)
+			{
+				MessageBox.Show(ex.Message);
+			}
 		}
 
 		private void FormPrintSettingCertificate_Shown(object sender, EventArgs e)
 		{
+			btn_next.Focus();
 		}
 
 		private void rbtn_director_CheckedChanged(object sender, EventArgs e)
 		{
+			// 院長: 院長と獣医師の一覧から、院長を選ぶ
+			RadioButton radio = (RadioButton)sender;
+			if (!radio.Checked)
+			{
+				return;
+			}
+			ComboBox names = RepNameBox(radio);
+			SetRepNameItems(names, false);
+			if (names.Items.Count > 0)
+			{
+				names.SelectedIndex = 0;
+			}
 		}
 
 		private void rbtn_attending_CheckedChanged(object sender, EventArgs e)
 		{
+			// 担当医: 職員の一覧から、記録の担当者を選ぶ
+			RadioButton radio = (RadioButton)sender;
+			if (!radio.Checked)
+			{
+				return;
+			}
+			ComboBox names = RepNameBox(radio);
+			SetRepNameItems(names, true);
+			names.SelectedIndex = names.Items.IndexOf(StrRepDirector);
 		}
 
 		private void m_frmpreview_Shown(object sender, EventArgs e)
 		{
+			Timer1.Stop();
+			lbl_msg.Visible = false;
+			Cursor = Cursors.Default;
 		}
 
 		private void cbx_comment_fk_CheckedChanged(object sender, EventArgs e)
 		{
+			cbbx_comment_fk.Enabled = cbx_comment_fk.Checked;
+			tbx_comment_fk.Enabled = cbx_comment_fk.Checked;
 		}
 
 		private void cbx_comment_nk_CheckedChanged(object sender, EventArgs e)
 		{
+			cbbx_comment_nk.Enabled = cbx_comment_nk.Checked;
+			tbx_comment_nk.Enabled = cbx_comment_nk.Checked;
 		}
 
 		private void cbbx_comment_nk_SelectedIndexChanged(object sender, EventArgs e)
 		{
+			// 検査の一般名を選ぶと、その検査項目を入れる
+			tbx_comment_nk.Text = CommentOf(m_comments_nk, cbbx_comment_nk.SelectedIndex, "kensa_item_name");
 		}
 
 		private void tbx_ky_number_Leave(object sender, EventArgs e)
 		{
+			// 連番の始めは 1 から 99999 の数
+			string text = tbx_ky_number.Text.Trim();
+			if (text.Length == 0)
+			{
+				return;
+			}
+			if (!Versioned.IsNumeric(text) || Conversion.Val(text) < 1 || Conversion.Val(text) > 99999 || text.Contains("."))
+			{
+				MessageBox.Show("番号は 1 から 99999 の数で入力してください。", "入力の確認", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				tbx_ky_number.Focus();
+				return;
+			}
+			tbx_ky_number.Text = Conversions.ToString(Conversions.ToInteger(text));
 		}
 
 		/// <summary>
@@ -1438,6 +1686,118 @@ namespace EvviZo
 		internal string pum
 		{
 			get { return print_color; }
+		}
+
+		// The comment lists of the heartworm exam (test companies and their comments) and the cat exam
+		// (general names and their items), as read at Load.
+		private DataTable m_comments_fk = new DataTable();
+		private DataTable m_comments_nk = new DataTable();
+
+		/// <summary>
+		/// Lists a comment master's names in the box; returns its rows for the comment they stand for.
+		/// </summary>
+		private DataTable ListComments(ComboBox box, string sql, string name_column)
+		{
+			DataTable comments = new DataTable();
+			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.tsd))
+			{
+				adapter.Fill(comments);
+			}
+			box.Items.Clear();
+			foreach (DataRow row in comments.Rows)
+			{
+				box.Items.Add(Conversions.ToString(row[name_column]));
+			}
+			return comments;
+		}
+
+		private static string CommentOf(DataTable comments, int index, string comment_column)
+		{
+			if (index < 0 || index >= comments.Rows.Count || Information.IsDBNull(comments.Rows[index][comment_column]))
+			{
+				return "";
+			}
+			return Conversions.ToString(comments.Rows[index][comment_column]);
+		}
+
+		private void ShowPrinter()
+		{
+			lbl_prt_name.Text = printer_name;
+			lbl_paper_name.Text = paper_name;
+			lbl_land.Text = print_landscape == (string)global::g.kk.abpn() ? "横" : "縦";
+		}
+
+		/// <summary>
+		/// The rabies tag number printed: none, the injection number, or serial numbers from the
+		/// number entered.
+		/// </summary>
+		private void ShowKyNumber()
+		{
+			flg_ky_number = !rbtn_ky_number_none.Checked;
+			pnl_ky_number.Enabled = rbtn_ky_number_serial.Checked;
+		}
+
+		// The certificate kinds' control name endings, in the order of VACCINE .. NEKOKENSA.
+		private static readonly string[] KIND_KEYS = new string[] { "va", "fi", "ky", "fk", "nk" };
+
+		private string KindKey()
+		{
+			return prefAprinttype >= 0 && prefAprinttype < KIND_KEYS.Length ? KIND_KEYS[prefAprinttype] : KIND_KEYS[0];
+		}
+
+		// The control named name_<kind>, or null where the kind has none.
+		private T KindControl<T>(string name, string key) where T : Control
+		{
+			Control[] found = Controls.Find(name + "_" + key, true);
+			return found.Length > 0 ? found[0] as T : null;
+		}
+
+		// The representative box of the tab whose radio button this is (rbtn_director_va → cbbx_repname_va).
+		private ComboBox RepNameBox(RadioButton radio)
+		{
+			return KindControl<ComboBox>("cbbx_repname", radio.Name.Substring(radio.Name.LastIndexOf('_') + 1));
+		}
+
+		private bool PrintDupe()
+		{
+			CheckBox dupe = KindControl<CheckBox>("cbx_print_dupe", KindKey());
+			return dupe != null && dupe.Checked;
+		}
+
+		/// <summary>
+		/// The certificate as chosen here: its title, the pet (with ちゃん, age or birthday), the owner
+		/// when shown, the representative and the comment, one line each.
+		/// </summary>
+		private C1.C1Report.C1Report MakeCertificate()
+		{
+			string key = KindKey();
+			List<string> lines = new List<string>();
+			lines.Add(TabControl1.TabPages[Array.IndexOf(KIND_KEYS, key)].Text);
+			CheckBox chan = KindControl<CheckBox>("cbx_pet_chan", key);
+			Label pet = KindControl<Label>("lbl_pet", key);
+			lines.Add("ペット: " + (DrPet == null ? "" : DrPet.c) + (chan != null && chan.Checked ? "ちゃん" : "") + (pet != null && pet.Text.Length > 0 ? "  " + pet.Text : ""));
+			if (cbx_disp_owner.Checked)
+			{
+				lines.Add("飼い主: " + lbl_owner_name.Text + "  " + lbl_owner_addr.Text + "  " + lbl_owner_tel.Text);
+			}
+			ComboBox representative = KindControl<ComboBox>("cbbx_repname", key);
+			lines.Add("獣医師: " + (representative == null ? "" : representative.Text));
+			CheckBox comment = key == "va" ? cbx_comment_va_abt : KindControl<CheckBox>("cbx_comment", key);
+			TextBox comment_text = key == "va" ? tbx_comment_va_abt : KindControl<TextBox>("tbx_comment", key);
+			if (comment != null && comment.Checked && comment_text != null)
+			{
+				lines.Add(comment_text.Text);
+			}
+			C1.C1Report.C1Report report = new C1.C1Report.C1Report();
+			report.ReportName = lines[0];
+			C1.C1Report.Section detail = report.Sections.Detail;
+			detail.Visible = true;
+			detail.Height = 500 * lines.Count;
+			for (int i = 0; i < lines.Count; i++)
+			{
+				detail.Fields.Add("line" + i, lines[i], 0, 500 * i, 9000, 450);
+			}
+			return report;
 		}
 	}
 }

@@ -89,6 +89,12 @@ namespace App.Settings
 
         internal const string TBL_TREAT = "TBL_TREAT";
 
+        // The rabies masters of product names and manufacturers (ValdaVik's DialogPvntKyokenProductName and
+        // DialogPvntKyokenManufacturer keep them); the rabies entry offers their first names as the defaults.
+        internal const string PVNT_KYOKEN_PRODUCT_NAME = "PvntKyoken_ProductName";
+
+        internal const string MST_PVNT_PRODUCT_MANUFACTURER = "MST_PVNT_PRODUCT_MANUFACTURER";
+
         // Tables of the e-karte's dialogs (vaccine, exam, SOAP, schema, memo and print dialogs), and the columns
         // of the memo and medicine tables.
         internal const string TBL_MEDICAL_TERM = "TBL_MEDICAL_TERM";
