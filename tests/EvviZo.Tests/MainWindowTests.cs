@@ -17,6 +17,12 @@ namespace EvviZo.Tests.Jobs
 
 		public ModalCloser()
 		{
+			// A reception screen an earlier test left open stops its minute reload, as leaving it by its own buttons
+			// does (resetChk); else its tick would fire inside this test's modal loop.
+			foreach (FormReceptionEpark reception in Application.OpenForms.OfType<FormReceptionEpark>().ToList())
+			{
+				Reflect.Call(reception, "resetChk");
+			}
 			timer.Tick += (s, e) =>
 			{
 				foreach (Form f in Application.OpenForms.Cast<Form>().Where(f => f.Modal).ToList())

@@ -236,7 +236,7 @@ namespace EvviZo.Tests.Jobs
 			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.a"), true);
 			Reflect.Set(owner, "x", "山田");
 			Reflect.Set(owner, "mh", "花子");
-			Reflect.Set(karte, "Settings", owner);
+			Reflect.Set(karte, "msz", owner);
 			DataTable card = new DataTable();
 			foreach (string column in new[] { "代診者", "担当者", "担当理由", "予防済" })
 			{
