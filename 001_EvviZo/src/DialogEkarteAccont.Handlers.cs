@@ -206,13 +206,7 @@ namespace EvviZo
 				last_spec_id = Conversions.ToInteger(spec["spec_id"]);
 				consult_date = Conversions.ToString(spec["consult_date"]);
 				diagnoses = new string[] { Conversions.ToString(spec["diagnosis1"]), Conversions.ToString(spec["diagnosis2"]) };
-				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
-				{
-					SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.TBL_SPEC_DETAIL + " where spec_id = @spec_id", cn);
-					cmd.Parameters.AddWithValue("@spec_id", last_spec_id);
-					cn.Open();
-					details.Load(cmd.ExecuteReader());
-				}
+				details = UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, last_spec_id);
 			}
 			DialogSpecDetailLastDo dialog = new DialogSpecDetailLastDo(last_spec_id, consult_date, this.lbl_karte_no.Text, this.lbl_pet_name.Text, details.Rows.Count, diagnoses);
 			if (dialog.ShowDialog(this) != DialogResult.Yes)

@@ -445,6 +445,7 @@ namespace EvviZo
 			//
 			this.c1fg_spec_detail.Location = new System.Drawing.Point(6, 22);
 			this.c1fg_spec_detail.Name = "c1fg_spec_detail";
+			this.c1fg_spec_detail.Rows.Count = 1;
 			this.c1fg_spec_detail.Size = new System.Drawing.Size(400, 200);
 			this.c1fg_spec_detail.TabIndex = 41;
 			//

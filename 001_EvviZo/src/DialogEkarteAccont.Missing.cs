@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -12,10 +13,24 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:1905
+		// .cs:1905 (Load): the spec sets (SET_ID, which the set list's double-click reads); a failed read leaves the list
+		// empty, as the fee tables do.
 		private void load_set_spec()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.load_set_spec");
+			DataTable sets = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter("select * from " + global::w.ac.MST_SPECSET, global::w.ac.tsd))
+				{
+					adapter.Fill(sets);
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				ProjectData.ClearProjectError();
+			}
+			UserCtrlEkarteAccount.ShowRows(this.c1fg_specset, sets.Select(), sets);
 		}
 
 		// .cs:1907,2055 (Load, the fee display type chosen) and the display type's radios: the fees picked shown again.
@@ -24,98 +39,129 @@ namespace EvviZo
 			this.output_element_by_selectget(this.ohRowsDisplatTax);
 		}
 
-		// .cs:1912
+		// .cs:1912 (Load, a stored spec): its diagnoses and onset dates in their boxes (the columns the last spec is read by).
 		private void load_spec(int flag_transfer)
 		{
-			throw new NotSupportedException("DialogEkarteAccont.load_spec");
+			DataTable spec = UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC, flag_transfer);
+			if (spec.Rows.Count == 0)
+			{
+				return;
+			}
+			DataRow row = spec.Rows[0];
+			this.set_diagnoses(new string[] { Conversions.ToString(row["diagnosis1"]), Conversions.ToString(row["diagnosis2"]) });
+			this.tbx_onsetdate1_pf.Text = Conversions.ToString(row["onset_date1"]);
+			this.tbx_onsetdate2_pf.Text = Conversions.ToString(row["onset_date2"]);
 		}
 
-		// .cs:1913
+		// .cs:1913 (Load, a stored spec): its details, in their pairs of rows (single_header).
 		private void load_spec_detail(int flag_transfer)
 		{
-			throw new NotSupportedException("DialogEkarteAccont.load_spec_detail");
+			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
+			this.add_spec_detail_rows(UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, flag_transfer).Select());
+			this.single_header(this.c1fg_spec_detail);
 		}
 
-		// .cs:1925
+		// .cs:1925 (Load): the settings an account works with, as the account screen (FormAccount.LoadMasterData) and the
+		// sales entry (w.ae.xU) read them: the spec account setting the details are drawn by, the insurances.
 		private void input_load_common_data()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.input_load_common_data");
+			global::w.ag.LoadSpecAccntSettingFromDB();
+			global::w.ag.LoadInsInfo();
+			global::w.ag.LoadInsPlan();
 		}
 
-		// .cs:1926
+		// .cs:1926 (Load): the karte's number and the pet's name, which the copy and the last spec hand on.
 		private void load_karte_info()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.load_karte_info");
+			this.lbl_karte_no.Text = this.ohKarteItem.aao;
+			this.lbl_pet_name.Text = this.ohKarteItem.c;
 		}
 
-		// .cs:1930
+		// .cs:1930 (Load): each category button holds its category's number, which its MouseClick reads (as FormAccount's
+		// category buttons do).
 		private void load_returner_Event()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.load_returner_Event");
+			Button[] categories = { this.dbtn_consult_category1, this.dbtn_consult_category2, this.dbtn_consult_category3, this.dbtn_consult_category4, this.dbtn_consult_category5, this.dbtn_consult_category6, this.dbtn_consult_category7, this.dbtn_consult_category8 };
+			for (int i = 0; i < categories.Length; i++)
+			{
+				categories[i].Tag = Conversions.ToString(i + 1);
+			}
 		}
 
-		// .cs:1931
+		// .cs:1931 (Load): the fee and set lists as list grids (init_grid).
 		private void load_returner_Eval()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.load_returner_Eval");
+			this.init_grid(this.c1fg_contents);
+			this.init_grid(this.c1fg_specset);
 		}
 
-		// .cs:1946
+		// .cs:1946 (OK): a stored spec is saved only while no other computer holds its lock; else who holds it is told.
 		private bool can_save_spec(int flag_transfer)
 		{
-			throw new NotSupportedException("DialogEkarteAccont.can_save_spec");
+			if (global::w.e.LockSpec(flag_transfer))
+			{
+				return true;
+			}
+			global::w.e.ShowLockingMsg(flag_transfer);
+			return false;
 		}
 
 		// .cs:2088,2159 (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
 		// order (as FormAccount's fee list shows them).
 		private void output_element_by_selectget(DataRow[] rows)
 		{
-			C1.Win.C1FlexGrid.C1FlexGrid grid = this.c1fg_contents;
-			grid.Rows.Count = grid.Rows.Fixed;
-			if (rows == null)
-			{
-				return;
-			}
-			foreach (DataRow row in rows)
-			{
-				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed);
-			}
+			UserCtrlEkarteAccount.ShowRows(this.c1fg_contents, rows, this.ohTableVFD);
 		}
 
-		// .cs:2246
+		// .cs:2246 (OK): the spec holds details (the account screen and the sales entry refuse an account without any:
+		// CheckDetailCount, ValidateHasItems); without any this save asks first.
 		private bool is_input_complete()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.is_input_complete");
+			return this.c1fg_spec_detail.Rows.Count > this.c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .cs:2249
+		// .cs:2249 (OK): the onset dates entered are dates (the check their boxes have in the treatment pane and the
+		// account screen); a wrong one is told and keeps the dialog open.
 		private bool check_spec_input()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.check_spec_input");
+			foreach (TextBox dateBox in new TextBox[] { this.tbx_onsetdate1_pf, this.tbx_onsetdate2_pf })
+			{
+				string err = "";
+				if (dateBox.Text != "" && !global::w.e.a(dateBox.Text, ref err))
+				{
+					MessageBox.Show(err, (string)global::g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					dateBox.Focus();
+					return false;
+				}
+			}
+			return true;
 		}
 
-		// .cs:2252
+		// .cs:2252 (OK, after the checks): what a spec and its details write (the columns and statements of TBL_SPEC and
+		// TBL_SPEC_DETAIL) no piece shows; the account screen's own save (FormAccount.SaveAccount) is left the same way.
+		// save_spec shows the failure and the dialog stays open.
 		private bool insert_spec()
 		{
 			throw new NotSupportedException("DialogEkarteAccont.insert_spec");
 		}
 
-		// .cs:2824,2828
+		// .cs:2824,2828 (the sort button, and the column sort cancelled): the details in the order of their group (the
+		// column the account screen sorts by), each detail kept with its note row.
 		private void sort_spec_detail_rows()
 		{
-			throw new NotSupportedException("DialogEkarteAccont.sort_spec_detail_rows");
+			UserCtrlEkarteAccount.SortDetailPairs(this.c1fg_spec_detail, (string)global::g.kk.yiw());
 		}
 
-		// (tool tip Popup)
+		// The fee list's tool tip Popup: shown only over a fee, as the tool tips of the lists elsewhere.
 		private void c1SuperTooltip1_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new NotSupportedException("DialogEkarteAccont.c1SuperTooltip1_Popup");
+			e.Cancel = this.c1fg_contents.MouseRow < this.c1fg_contents.Rows.Fixed;
 		}
 
-		// (tool tip Popup)
+		// The details' tool tip Popup
 		private void c1SuperTooltip2_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new NotSupportedException("DialogEkarteAccont.c1SuperTooltip2_Popup");
+			e.Cancel = this.c1fg_spec_detail.MouseRow < this.c1fg_spec_detail.Rows.Fixed;
 		}
 	}
 }

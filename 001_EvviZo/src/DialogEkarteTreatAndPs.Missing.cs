@@ -1,3 +1,4 @@
+using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -12,22 +13,37 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:418
+		// .cs:418 (ReloadSpecDetail: a spec chosen in the spec lists): the chosen spec's details (m_dt4SpecData, by the spec's
+		// id) in the simple detail list.
 		private void ShowSpecDetail()
 		{
-			throw new NotSupportedException("DialogEkarteTreatAndPs.ShowSpecDetail");
+			string key = (string)global::g.kk.yhl();
+			int index = cbbx_specselect.SelectedIndex;
+			DataRow[] rows = index < 0 || index >= m_dt4Data.Rows.Count ? new DataRow[0] : Array.FindAll(m_dt4SpecData.Select(), dr => Equals(dr[key], m_dt4Data.Rows[index][key]));
+			UserCtrlEkarteAccount.ShowRows(c1fg_spec_detail_simple, rows, m_dt4SpecData);
 		}
 
-		// .cs:977
+		// .cs:977 (AddSpec, after a fee item or a set went to the account): the account pane's masters and lists read again,
+		// as its LoadData says a caller may run it.
 		private void RefreshAccount()
 		{
-			throw new NotSupportedException("DialogEkarteTreatAndPs.RefreshAccount");
+			m_EkarteAccount.LoadData();
 		}
 
-		// .cs:1050
+		// .cs:1050 (AddSpecByCode, once the item was added): the consult's specs and their details read again (LoadSpecData),
+		// listed by their sheet number (the column the account screen numbers its sheets by); the last is shown.
 		private void RefreshSpecList()
 		{
-			throw new NotSupportedException("DialogEkarteTreatAndPs.RefreshSpecList");
+			m_dt4Data.Clear();
+			m_dt4SpecData.Clear();
+			LoadSpecData();
+			cbbx_specselect.Items.Clear();
+			foreach (DataRow dr in m_dt4Data.Rows)
+			{
+				cbbx_specselect.Items.Add(Conversions.ToString(dr[(string)global::g.kk.yhs()]));
+			}
+			cbbx_specselect.SelectedIndex = cbbx_specselect.Items.Count - 1;
+			ShowSpecDetail();
 		}
 	}
 }

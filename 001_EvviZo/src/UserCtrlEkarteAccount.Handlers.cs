@@ -210,13 +210,7 @@ namespace EvviZo
 				lastSpecId = Conversions.ToInteger(spec["spec_id"]);
 				consultDate = Conversions.ToString(spec["consult_date"]);
 				diagnoses = new string[] { Conversions.ToString(spec["diagnosis1"]), Conversions.ToString(spec["diagnosis2"]) };
-				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
-				{
-					SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.TBL_SPEC_DETAIL + " where spec_id = @spec_id", cn);
-					cmd.Parameters.AddWithValue("@spec_id", lastSpecId);
-					cn.Open();
-					details.Load(cmd.ExecuteReader());
-				}
+				details = ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, lastSpecId);
 			}
 			DialogSpecDetailLastDo dialog = new DialogSpecDetailLastDo(lastSpecId, consultDate, this._karteNo, this.lbl_pet_name.Text, details.Rows.Count, diagnoses);
 			if (dialog.ShowDialog(this) != DialogResult.Yes)
@@ -306,20 +300,10 @@ namespace EvviZo
 		private void xn(object sender, EventArgs e)
 		{
 			C1FlexGrid grid = this.c1fg_specset;
-			if (grid.Row < grid.Rows.Fixed || !this.TryLockSpec())
+			if (grid.Row >= grid.Rows.Fixed)
 			{
-				return;
+				this.b(Conversions.ToInteger(grid[grid.Row, "SET_ID"]), Conversions.ToString(this._settings.w));
 			}
-			DataTable details = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
-			{
-				SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.MST_SPECSET_DETAIL + " where SET_ID = @set_id", cn);
-				cmd.Parameters.AddWithValue("@set_id", grid[grid.Row, "SET_ID"]);
-				cn.Open();
-				details.Load(cmd.ExecuteReader());
-			}
-			this.AddSpecDetailRows(details.Select());
-			this.EditSpecEv?.Invoke(this._specId);
 		}
 
 		// 明細の写し: 明細の行と、この明細書のカルテ番号・飼い主・ペット・病名 (貼り付けの確認に出す)

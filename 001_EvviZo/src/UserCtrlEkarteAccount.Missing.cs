@@ -4,6 +4,7 @@ using System.Collections.Generic;
 using System.Data;
 using System.Data.SqlClient;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace EvviZo
@@ -19,34 +20,75 @@ namespace EvviZo
 			InitializeComponent();
 		}
 
-		// .cs:2076
+		// .cs:2076 (LoadData): the karte's number and the pet's name, which the copy and the last spec hand on.
 		private void xlj()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xlj");
+			this.lbl_karte_no.Text = this._karteNo;
+			this.lbl_pet_name.Text = this._settings.c;
 		}
 
-		// .cs:2077
+		// .cs:2077 (LoadData): the fee and set lists as list grids (SetupSimpleGrid); each category button holds its
+		// category's number, which its MouseClick reads (as FormAccount's category buttons do).
 		private void xlb()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xlb");
+			this.SetupSimpleGrid(this.c1fg_contents);
+			this.SetupSimpleGrid(this.c1fg_specset);
+			Button[] categories = { this.dbtn_consult_category1, this.dbtn_consult_category2, this.dbtn_consult_category3, this.dbtn_consult_category4, this.dbtn_consult_category5, this.dbtn_consult_category6, this.dbtn_consult_category7, this.dbtn_consult_category8 };
+			for (int i = 0; i < categories.Length; i++)
+			{
+				categories[i].Tag = Conversions.ToString(i + 1);
+			}
 		}
 
-		// .cs:2078
+		// .cs:2078 (LoadData): the spec sets (SET_ID, which the set list's double-click reads); a failed read leaves the
+		// list empty, as the fee masters do.
 		private void xlh()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xlh");
+			DataTable sets = new DataTable();
+			try
+			{
+				using (SqlDataAdapter adapter = new SqlDataAdapter("select * from " + global::w.ac.MST_SPECSET, global::w.ac.tsd))
+				{
+					adapter.Fill(sets);
+				}
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				ProjectData.ClearProjectError();
+			}
+			ShowRows(this.c1fg_specset, sets.Select(), sets);
 		}
 
-		// .cs:2079
+		// .cs:2079 (LoadData): a stored spec's row (the lock and permission checks read it) and its diagnoses and onset
+		// dates in their boxes.
 		private void xll()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xll");
+			if (this._specId == -1)
+			{
+				return;
+			}
+			this._specTable = ReadBySpecId(global::w.ac.TBL_SPEC, this._specId);
+			if (this._specTable.Rows.Count == 0)
+			{
+				return;
+			}
+			this._specRow = this._specTable.Rows[0];
+			this.SetDiagnoses(new string[] { Conversions.ToString(this._specRow["diagnosis1"]), Conversions.ToString(this._specRow["diagnosis2"]) });
+			this.tbx_onsetdate1_pf.Text = Conversions.ToString(this._specRow["onset_date1"]);
+			this.tbx_onsetdate2_pf.Text = Conversions.ToString(this._specRow["onset_date2"]);
 		}
 
-		// .cs:2080
+		// .cs:2080 (LoadData): a stored spec's details, in their pairs of rows (SetupDetailGrid).
 		private void xlc()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xlc");
+			if (this._specId == -1)
+			{
+				return;
+			}
+			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
+			this.AddSpecDetailRows(ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, this._specId).Select());
+			this.SetupDetailGrid(this.c1fg_spec_detail);
 		}
 
 		// .cs:2086,2230 (LoadData, the fee display type chosen) and the display type's radios: the fees picked shown again.
@@ -59,22 +101,13 @@ namespace EvviZo
 		// order (as FormAccount's fee list shows them).
 		private void a(DataRow[] rows)
 		{
-			C1.Win.C1FlexGrid.C1FlexGrid grid = this.c1fg_contents;
-			grid.Rows.Count = grid.Rows.Fixed;
-			if (rows == null)
-			{
-				return;
-			}
-			foreach (DataRow row in rows)
-			{
-				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed);
-			}
+			ShowRows(this.c1fg_contents, rows, this._ryokinTable);
 		}
 
-		// .cs:1292 (KeyDownEdit)
+		// .cs:1292 (the details' KeyDownEdit): the keys are checked by KeyPressEdit; nothing shows more to do here (the
+		// account dialog's twin is empty too).
 		private void a(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.a");
 		}
 
 		// .cs:2246 (the category's item drop-down closed): the fees of the item chosen (-1: closed without a choice).
@@ -89,52 +122,161 @@ namespace EvviZo
 			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .cs:3216 (tool tip Popup)
+		// .cs:3216 (the fee list's tool tip Popup): shown only over a fee, as the tool tips of the lists elsewhere.
 		private void sgk(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.sgk");
+			e.Cancel = this.c1fg_contents.MouseRow < this.c1fg_contents.Rows.Fixed;
 		}
 
-		// .cs:3232 (tool tip Popup)
+		// .cs:3232 (the details' tool tip Popup)
 		private void sgl(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.sgl");
+			e.Cancel = this.c1fg_spec_detail.MouseRow < this.c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .cs:3285,3294
+		// .cs:3285,3294 (the sort button, and the column sort cancelled): the details in the order of their group, each
+		// detail kept with its note row.
 		private void I()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.I");
+			SortDetailPairs(this.c1fg_spec_detail, "spec_gr_flg");
 		}
 
-		// DialogEkarteTreatAndPs.cs:970 (adds a set to the account)
+		// DialogEkarteTreatAndPs.cs:970 (the treatment's item list adds a set; the set list's double-click too): the set's
+		// fees after the details, once the spec's lock is taken; false when the set holds none.
 		internal bool b(int set_id, string pet_id)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.b");
+			if (!this.TryLockSpec())
+			{
+				return false;
+			}
+			DataTable details = new DataTable();
+			using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
+			{
+				SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.MST_SPECSET_DETAIL + " where SET_ID = @set_id", cn);
+				cmd.Parameters.AddWithValue("@set_id", set_id);
+				cn.Open();
+				details.Load(cmd.ExecuteReader());
+			}
+			if (details.Rows.Count == 0)
+			{
+				return false;
+			}
+			this.AddSpecDetailRows(details.Select());
+			this.EditSpecEv?.Invoke(this._specId);
+			return true;
 		}
 
-		// DialogEkarteTreatAndPs.cs:1112 (saves the account with the treatment)
+		// DialogEkarteTreatAndPs.cs:1112 (saves the account with the treatment): what a spec and its details write (the
+		// columns and statements of TBL_SPEC and TBL_SPEC_DETAIL) no piece shows; FormAccount's own save (SaveAccount)
+		// is left the same way. The treatment dialog's OK shows the failure and commits nothing.
 		internal void sge(SqlCommand sql_cmd, string now_str)
 		{
 			throw new NotSupportedException("UserCtrlEkarteAccount.sge");
 		}
 
-		// DialogEkarteTreatAndPs.cs:230 (may the treatment be saved with the account)
+		// DialogEkarteTreatAndPs.cs:230 (may the treatment be saved with the account): the spec's lock, as before any edit.
 		internal bool xld()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.xld");
+			return this.CanEditSpec();
 		}
 
-		// DialogEkarteTreatAndPs.cs:232
+		// DialogEkarteTreatAndPs.cs:232 (the account's input before it is saved): an account with no detail is refused
+		// with the message of FormAccount's and the sales entry's registration (CheckDetailCount, ValidateHasItems).
 		internal bool sgi()
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.sgi");
+			if (this.c1fg_spec_detail.Rows.Count > this.c1fg_spec_detail.Rows.Fixed)
+			{
+				return true;
+			}
+			MessageBox.Show((string)global::g.kk.asat() + (string)global::g.kk.asbi(), (string)global::g.kk.asbj(), MessageBoxButtons.OK, MessageBoxIcon.Information);
+			return false;
 		}
 
-		// DialogEkarteTreatAndPs.cs:975 (adds a fee item with its count to the account)
+		// DialogEkarteTreatAndPs.cs:975 (the treatment's item list adds a fee item with its count): the fee of the code
+		// after the details with the count as its quantity (visit_flg), once the spec's lock is taken; false when no fee
+		// has the code.
 		internal bool a(string code, string pet_id, int count)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.a");
+			DataRow[] fees = this._ryokinTable.Select("ryokin_code = " + code);
+			if (fees.Length == 0 || !this.TryLockSpec())
+			{
+				return false;
+			}
+			int line = this.c1fg_spec_detail.Rows.Count;
+			this.AddSpecDetailRows(new DataRow[] { fees[0] });
+			if (this.c1fg_spec_detail.Cols.IndexOf("visit_flg") >= 0)
+			{
+				this.c1fg_spec_detail[line, "visit_flg"] = count;
+			}
+			this.EditSpecEv?.Invoke(this._specId);
+			return true;
+		}
+
+		// A list shows the rows given (none for null): after its fixed columns, the columns of their table under their names.
+		// The account dialog's lists and the treatment dialog's simple detail list show their rows so too.
+		internal static void ShowRows(C1.Win.C1FlexGrid.C1FlexGrid grid, DataRow[] rows, DataTable table)
+		{
+			grid.Cols.Count = grid.Cols.Fixed + table.Columns.Count;
+			for (int col = 0; col < table.Columns.Count; col++)
+			{
+				grid.Cols[grid.Cols.Fixed + col].Name = table.Columns[col].ColumnName;
+			}
+			grid.Rows.Count = grid.Rows.Fixed;
+			foreach (DataRow row in rows ?? new DataRow[0])
+			{
+				grid.AddItem(row.ItemArray, grid.Rows.Count, grid.Cols.Fixed);
+			}
+		}
+
+		// The rows of a spec table (TBL_SPEC, TBL_SPEC_DETAIL) that belong to the spec.
+		internal static DataTable ReadBySpecId(string table, int specId)
+		{
+			DataTable rows = new DataTable();
+			using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+			{
+				SqlCommand cmd = new SqlCommand("select * from " + table + " where spec_id = @spec_id", cn);
+				cmd.Parameters.AddWithValue("@spec_id", specId);
+				cn.Open();
+				rows.Load(cmd.ExecuteReader());
+			}
+			return rows;
+		}
+
+		// The details (a detail row and its note row, as SetupDetailGrid pairs them) in the order of the column's value in
+		// the detail row, numbers by their value; pairs of the same value keep their order.
+		internal static void SortDetailPairs(C1.Win.C1FlexGrid.C1FlexGrid grid, string name)
+		{
+			int key = grid.Cols.IndexOf(name);
+			if (key < 0)
+			{
+				return;
+			}
+			List<object[]> rows = new List<object[]>();
+			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)
+			{
+				object[] cells = new object[grid.Cols.Count];
+				for (int col = 0; col < cells.Length; col++)
+				{
+					cells[col] = grid[row, col];
+				}
+				rows.Add(cells);
+			}
+			List<int> pairs = new List<int>();
+			for (int first = 0; first < rows.Count; first += 2)
+			{
+				pairs.Add(first);
+			}
+			int line = grid.Rows.Fixed;
+			foreach (int first in pairs.OrderBy(p => Versioned.IsNumeric(rows[p][key]) ? Conversions.ToDouble(rows[p][key]) : double.MaxValue))
+			{
+				for (int row = first; row < Math.Min(first + 2, rows.Count); row++, line++)
+				{
+					for (int col = 0; col < rows[row].Length; col++)
+					{
+						grid[line, col] = rows[row][col];
+					}
+				}
+			}
 		}
 	}
 }

@@ -141,6 +141,96 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("皮膚炎", TextOf(dialog, "tbx_diagnosis1_anicom_ipet"));
 		}
 
+		// OK asks to go on without details, then finds the onset date that is no date and keeps the dialog open; with the
+		// date mended the save goes on past the checks and its failure is shown. Load stops at w.ac, its first read.
+		[Fact]
+		public void DialogOkChecksItsInputBeforeTheSave()
+		{
+			DialogEkarteAccont dialog = Dialog();
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
+			{
+				((TextBox)Reflect.Get(dialog, "tbx_diagnosis1_pf")).Text = "外耳炎";
+				TextBox onset = (TextBox)Reflect.Get(dialog, "tbx_onsetdate1_pf");
+				onset.Text = "2027/02/30";
+				((Button)Reflect.Get(dialog, "btn_ok")).PerformClick();
+				onset.Text = "2027/02/10";
+				((Button)Reflect.Get(dialog, "btn_ok")).PerformClick();
+			}, out seen, f => f.DialogResult = DialogResult.Yes);
+
+			List<string> messages = seen.Where(f => f.GetType().Name == "MessageBoxForm").Select(Reflect.MessageOf).ToList();
+			Assert.IsType<TypeInitializationException>(stops.First());
+			Assert.Equal(6, messages.Count);
+			Assert.Equal("日付が正しくありません。", messages[2]);
+			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
+		}
+
+		// The pane as the treatment entry opens it: its load shows the karte and gives the category buttons their numbers
+		// (then stops choosing fees from the fee table w.ac left empty); the item list's fee goes in with its count once
+		// the spec's lock is taken, a code no fee has is refused, and the save's check wants a detail.
+		[Fact]
+		public void PaneLoadsAndTakesTheItemListsFees()
+		{
+			global::w.x pet = Pet();
+			pet.c = "ポチ";
+			UserCtrlEkarteAccount pane = new UserCtrlEkarteAccount(-1, "K-1", null, pet);
+			Form host = new Form();
+			host.Controls.Add(pane);
+			List<int> edited = new List<int>();
+			pane.EditSpecEv += id => edited.Add(id);
+			string shown = null;
+			bool refusedEmpty = false, added = false, unknown = true, savable = false;
+			object name = null, count = null;
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(host, () =>
+			{
+				shown = ((Label)Reflect.Get(pane, "lbl_karte_no")).Text + " " + ((Label)Reflect.Get(pane, "lbl_pet_name")).Text + " " + ((Button)Reflect.Get(pane, "dbtn_consult_category3")).Tag;
+				DataTable fees = (DataTable)Reflect.Get(pane, "_ryokinTable");
+				fees.Columns.Add("ryokin_code", typeof(int));
+				fees.Columns.Add("ryokin_name", typeof(string));
+				fees.Rows.Add(1201, "皮下注射");
+				fees.Rows.Add(1301, "点滴");
+				C1FlexGrid details = DetailsOf(pane);
+				details.Cols.Count = 4;
+				details.Cols[3].Name = "visit_flg";
+				refusedEmpty = !pane.sgi();
+				added = pane.a("1301", "7", 3);
+				unknown = pane.a("9999", "7", 1);
+				name = details[details.Rows.Fixed, "ryokin_name"];
+				count = details[details.Rows.Fixed, "visit_flg"];
+				savable = pane.xld() && pane.sgi();
+			}, out seen);
+
+			Assert.IsType<EvaluateException>(Assert.Single(stops));
+			Assert.Equal("K-1 ポチ 3", shown);
+			Assert.True(refusedEmpty);
+			Assert.Single(seen, f => f.GetType().Name == "MessageBoxForm");
+			Assert.True(added);
+			Assert.False(unknown);
+			Assert.Equal("点滴", name);
+			Assert.Equal(3, count);
+			Assert.True(savable);
+			Assert.Equal(new[] { -1 }, edited);
+		}
+
+		// 並べ替え puts the details in the order of their group and keeps each detail with its note row.
+		[Fact]
+		public void PaneSortKeepsEachDetailWithItsNote()
+		{
+			UserCtrlEkarteAccount pane = new UserCtrlEkarteAccount(-1, "K-1", null, Pet());
+			C1FlexGrid details = DetailsOf(pane);
+			details.Cols.Count = 4;
+			details.Cols[3].Name = "spec_gr_flg";
+			details.AddItem(new object[] { null, 1301, "点滴", 2 }, details.Rows.Count, 0);
+			details.AddItem(new object[] { null, null, "点滴の注記" }, details.Rows.Count, 0);
+			details.AddItem(new object[] { null, 1201, "皮下注射", 1 }, details.Rows.Count, 0);
+			details.AddItem(new object[] { null, null, "皮下注射の注記" }, details.Rows.Count, 0);
+
+			Reflect.Press(Reflect.Get(pane, "btn_sort_spec_detail"));
+
+			Assert.Equal(new object[] { "皮下注射", "皮下注射の注記", "点滴", "点滴の注記" }, Enumerable.Range(details.Rows.Fixed, 4).Select(r => details[r, "ryokin_name"]));
+		}
+
 		// The treatment entry's pane, for a new spec: 昨日 and the per-spec discount (then a rate, at most 100%) each take the spec's lock
 		// and tell the spec was edited; an onset date that is no date is told and taken back; 前回の病名 stops at w.ac.
 		[Fact]
