@@ -182,14 +182,13 @@ namespace EvviZo
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
-					string updated = (string)global::g.kk.anxk();
 					if (add)
 					{
-						command.CommandText = "INSERT INTO " + global::w.ac.Z + " (" + COL_PET_ID + ", " + COL_BASIC_INFO + ", " + COL_ANAMNESIS + ", " + COL_ALLERGY + ", " + updated + ") VALUES (@pet_id, @basic_info, @anamnesis, @allergy, @updated)";
+						command.CommandText = "INSERT INTO " + global::w.ac.Z + " (" + COL_PET_ID + ", " + COL_BASIC_INFO + ", " + COL_ANAMNESIS + ", " + COL_ALLERGY + ", " + (string)global::g.kk.anxk() + ") VALUES (@pet_id, @basic_info, @anamnesis, @allergy, @updated)";
 					}
 					else
 					{
-						command.CommandText = "UPDATE " + global::w.ac.Z + " SET " + COL_BASIC_INFO + " = @basic_info, " + COL_ANAMNESIS + " = @anamnesis, " + COL_ALLERGY + " = @allergy, " + updated + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+						command.CommandText = "UPDATE " + global::w.ac.Z + " SET " + COL_BASIC_INFO + " = @basic_info, " + COL_ANAMNESIS + " = @anamnesis, " + COL_ALLERGY + " = @allergy, " + (string)global::g.kk.anxk() + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
 					}
 					command.Parameters.AddWithValue("@pet_id", mycurPetNumId);
 					command.Parameters.AddWithValue("@basic_info", tbx_basic_info.Text);

@@ -174,14 +174,13 @@ namespace EvviZo
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
-					string updated = (string)global::g.kk.anxd();
 					if (add)
 					{
-						command.CommandText = "INSERT INTO " + global::w.ac.I + " (" + COL_PET_ID + ", " + COL_INQUIRY + ", " + updated + ") VALUES (@pet_id, @inquiry, @updated)";
+						command.CommandText = "INSERT INTO " + global::w.ac.I + " (" + COL_PET_ID + ", " + COL_INQUIRY + ", " + (string)global::g.kk.anxd() + ") VALUES (@pet_id, @inquiry, @updated)";
 					}
 					else
 					{
-						command.CommandText = "UPDATE " + global::w.ac.I + " SET " + COL_INQUIRY + " = @inquiry, " + updated + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+						command.CommandText = "UPDATE " + global::w.ac.I + " SET " + COL_INQUIRY + " = @inquiry, " + (string)global::g.kk.anxd() + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
 					}
 					command.Parameters.AddWithValue("@pet_id", pet_id);
 					command.Parameters.AddWithValue("@inquiry", tbx_inquiry.Text);

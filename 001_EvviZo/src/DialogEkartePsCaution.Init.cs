@@ -145,15 +145,13 @@ namespace EvviZo
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
-					string caution = (string)global::g.kk.ancn();
-					string updated = (string)global::g.kk.ancr();
 					if (add)
 					{
-						command.CommandText = "INSERT INTO " + global::w.ac.P + " (" + COL_PET_ID + ", " + caution + ", " + updated + ") VALUES (@pet_id, @caution, @updated)";
+						command.CommandText = "INSERT INTO " + global::w.ac.P + " (" + COL_PET_ID + ", " + (string)global::g.kk.ancn() + ", " + (string)global::g.kk.ancr() + ") VALUES (@pet_id, @caution, @updated)";
 					}
 					else
 					{
-						command.CommandText = "UPDATE " + global::w.ac.P + " SET " + caution + " = @caution, " + updated + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+						command.CommandText = "UPDATE " + global::w.ac.P + " SET " + (string)global::g.kk.ancn() + " = @caution, " + (string)global::g.kk.ancr() + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
 					}
 					command.Parameters.AddWithValue("@pet_id", m_pet_id);
 					command.Parameters.AddWithValue("@caution", tbx_ps_caution.Text);

@@ -1388,8 +1388,7 @@ namespace EvviZo
 			}
 			int col = Math.Max(c1fg_medicine_list.Col, c1fg_medicine_list.Cols.Fixed);
 			tbx_medicine_name.Text = Conversions.ToString(c1fg_medicine_list[c1fg_medicine_list.Row, col]).Trim();
-			string efficacy = (string)global::g.kk.yqm();
-			lbl_medicine_efficacy.Text = row.Table.Columns.Contains(efficacy) ? Conversions.ToString(row[efficacy]).Trim() : "";
+			lbl_medicine_efficacy.Text = row.Table.Columns.Contains((string)global::g.kk.yqm()) ? Conversions.ToString(row[(string)global::g.kk.yqm()]).Trim() : "";
 		}
 
 		// A double click chooses the medicine and adds it.

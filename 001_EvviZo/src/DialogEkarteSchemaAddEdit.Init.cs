@@ -1302,10 +1302,9 @@ namespace EvviZo
 		private void Display_Schema()
 		{
 			Image p_image = null;
-			string p_column = (string)global::g.kk.anhh();
-			if (__CurrentShema != null && __CurrentShema.Table.Columns.Contains(p_column) && __CurrentShema[p_column] is byte[])
+			if (__CurrentShema != null && __CurrentShema.Table.Columns.Contains((string)global::g.kk.anhh()) && __CurrentShema[(string)global::g.kk.anhh()] is byte[])
 			{
-				using (System.IO.MemoryStream p_stream = new System.IO.MemoryStream((byte[])__CurrentShema[p_column]))
+				using (System.IO.MemoryStream p_stream = new System.IO.MemoryStream((byte[])__CurrentShema[(string)global::g.kk.anhh()]))
 				using (Image p_saved = Image.FromStream(p_stream))
 				{
 					p_image = new Bitmap(p_saved);

@@ -124,14 +124,13 @@ namespace EvviZo
 				amount += (amount != "" ? " " : "") + cbbx_amount2.Text.Trim();
 			}
 			string dose = cbbx_dose_days.Text.Trim() != "" ? cbbx_dose_days.Text.Trim() + "日分" : (cbbx_dose_count.Text.Trim() != "" ? cbbx_dose_count.Text.Trim() + "回分" : "");
-			string medicine_no = (string)global::g.kk.ypr();
-			if (m_dr_selected != null && m_dr_selected.Table.Columns.Contains(medicine_no))
+			if (m_dr_selected != null && m_dr_selected.Table.Columns.Contains((string)global::g.kk.ypr()))
 			{
-				dr[medicine_no] = m_dr_selected[medicine_no];
+				dr[(string)global::g.kk.ypr()] = m_dr_selected[(string)global::g.kk.ypr()];
 			}
-			else if (dr.IsNull(medicine_no))
+			else if (dr.IsNull((string)global::g.kk.ypr()))
 			{
-				dr[medicine_no] = 0;
+				dr[(string)global::g.kk.ypr()] = 0;
 			}
 			dr[(string)global::g.kk.ahbq()] = tbx_name.Text.Trim();
 			dr[(string)global::g.kk.ahbr()] = amount;
