@@ -731,6 +731,7 @@ namespace EvviZo
 				return;
 			}
 			string consult_day = Operators.CompareString(lbl_consult_date.Text, "", false) != 0 ? lbl_consult_date.Text : this.start_date;
+			System.Data.DataTable loaded = this.dt_categories;
 			try
 			{
 				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
@@ -757,15 +758,22 @@ namespace EvviZo
 					}
 					else
 					{
-						// The consult's records are written again with the edited one.
+						// The consult's records are written again with the edited one; the delete takes the records it
+						// is given (dt_categories) as the consult's own, so it is given this consult's alone.
 						int consult_num = Conversions.ToInteger(edit[(string)global::g.kk.ahax()]);
-						delete_medical_record_jobs(cmd, consult_num);
+						System.Data.DataTable consult = this.dt_categories.Clone();
 						foreach (System.Data.DataRow row in this.dt_categories.Rows)
 						{
 							if (Conversions.ToInteger(row[(string)global::g.kk.ahax()]) == consult_num)
 							{
-								rows.Add(row);
+								consult.ImportRow(row);
 							}
+						}
+						this.dt_categories = consult;
+						delete_medical_record_jobs(cmd, consult_num);
+						foreach (System.Data.DataRow row in consult.Rows)
+						{
+							rows.Add(row);
 						}
 					}
 					foreach (System.Data.DataRow row in rows)
@@ -779,6 +787,7 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
+				this.dt_categories = loaded;
 				MessageBox.Show((string)global::g.kk.anmd() + ex.Message, (string)global::g.kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
