@@ -1,4 +1,3 @@
-using System.Collections.Generic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Windows.Forms;
@@ -119,12 +118,6 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
-		// The pet's prescription sets 1-3 as the treatment dialog read them (its set table): the checked
-		// ones are deleted with their items.
-		private const string COL_PET_ID = "pet_id";
-		private const string COL_SET_NO = "set_no";
-		private const string COL_PS_SET_ID = "ps_set_id";
-
 		private void cbx_ps_set2_CheckedChanged(object sender, EventArgs e)
 		{
 			UpdateOkButton();
@@ -135,49 +128,34 @@ namespace EvviZo
 			UpdateOkButton();
 		}
 
+		// The checked sets are deleted with their items by the statement SavePsSet clears a set with.
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
-			List<int> set_nos = new List<int>();
 			CheckBox[] boxes = { cbx_ps_set1, cbx_ps_set2, cbx_ps_set3 };
-			for (int i = 0; i < boxes.Length; i++)
-			{
-				if (boxes[i].Checked)
-				{
-					set_nos.Add(i + 1);
-				}
-			}
-			if (m_dt_ps_set == null || m_dt_ps_set.Rows.Count == 0)
-			{
-				MessageBox.Show("削除する処方セットが登録されていません。", "処方セットの削除", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
-			if (MessageBox.Show("選択した処方セットを削除しますか？", "処方セットの削除", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
-			{
-				return;
-			}
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection sql_con = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
 				{
-					connection.Open();
-					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
-					command.Transaction = connection.BeginTransaction();
-					command.Parameters.AddWithValue("@pet_id", m_dt_ps_set.Rows[0][COL_PET_ID]);
-					System.Data.SqlClient.SqlParameter set_no = command.Parameters.Add("@set_no", SqlDbType.Int);
-					foreach (int no in set_nos)
+					sql_con.Open();
+					System.Data.SqlClient.SqlCommand sql_cmd = sql_con.CreateCommand();
+					sql_cmd.Transaction = sql_con.BeginTransaction();
+					string pet = Conversions.ToString(m_dt_ps_set.Rows[0][(string)global::g.kk.yha()]);
+					for (int i = 0; i < boxes.Length; i++)
 					{
-						set_no.Value = no;
-						command.CommandText = "DELETE FROM " + global::w.ac.i + " WHERE " + COL_PS_SET_ID + " IN (SELECT " + COL_PS_SET_ID + " FROM " + global::w.ac.ob + " WHERE " + COL_PET_ID + " = @pet_id AND " + COL_SET_NO + " = @set_no)";
-						command.ExecuteNonQuery();
-						command.CommandText = "DELETE FROM " + global::w.ac.ob + " WHERE " + COL_PET_ID + " = @pet_id AND " + COL_SET_NO + " = @set_no";
-						command.ExecuteNonQuery();
+						if (boxes[i].Checked)
+						{
+							sql_cmd.CommandText = (string)global::g.kk.adpt() + global::w.ac.i + (string)global::g.kk.ayby() + global::w.ac.ob + (string)global::g.kk.ypz() + pet + (string)global::g.kk.aybz() + Conversions.ToString(i + 1) + (string)global::g.kk.ycw() + (string)global::g.kk.yqa();
+							sql_cmd.ExecuteNonQuery();
+							sql_cmd.CommandText = (string)global::g.kk.yyl() + global::w.ac.ob + (string)global::g.kk.ypz() + pet + (string)global::g.kk.aybz() + Conversions.ToString(i + 1) + (string)global::g.kk.yqa();
+							sql_cmd.ExecuteNonQuery();
+						}
 					}
-					command.Transaction.Commit();
+					sql_cmd.Transaction.Commit();
 				}
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("処方セットを削除できませんでした。" + ex.Message, "処方セットの削除", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show((string)global::g.kk.ayca() + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
 			DialogResult = System.Windows.Forms.DialogResult.OK;
@@ -194,7 +172,7 @@ namespace EvviZo
 			CheckBox[] boxes = { cbx_ps_set1, cbx_ps_set2, cbx_ps_set3 };
 			for (int i = 0; i < boxes.Length; i++)
 			{
-				string name = "処方セット" + Conversions.ToString(i + 1);
+				string name = (string)global::g.kk.zos() + Conversions.ToString(i + 1);
 				try
 				{
 					DataRow[] rows = m_dt_ps_set.Select((string)global::g.kk.ypc() + Conversions.ToString(i + 1));

@@ -274,7 +274,7 @@ namespace EvviZo
 			this.rbtn_admin_IM.Name = "rbtn_admin_IM";
 			this.rbtn_admin_IM.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IM.TabIndex = 16;
-			this.rbtn_admin_IM.Text = "筋注";
+			this.rbtn_admin_IM.Text = "IM";
 			this.rbtn_admin_IM.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_PO
@@ -283,7 +283,7 @@ namespace EvviZo
 			this.rbtn_admin_PO.Name = "rbtn_admin_PO";
 			this.rbtn_admin_PO.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_PO.TabIndex = 17;
-			this.rbtn_admin_PO.Text = "経口";
+			this.rbtn_admin_PO.Text = "PO";
 			this.rbtn_admin_PO.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IV
@@ -292,7 +292,7 @@ namespace EvviZo
 			this.rbtn_admin_IV.Name = "rbtn_admin_IV";
 			this.rbtn_admin_IV.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IV.TabIndex = 18;
-			this.rbtn_admin_IV.Text = "静注";
+			this.rbtn_admin_IV.Text = "IV";
 			this.rbtn_admin_IV.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SC
@@ -301,7 +301,7 @@ namespace EvviZo
 			this.rbtn_admin_SC.Name = "rbtn_admin_SC";
 			this.rbtn_admin_SC.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SC.TabIndex = 19;
-			this.rbtn_admin_SC.Text = "皮下注";
+			this.rbtn_admin_SC.Text = "SC";
 			this.rbtn_admin_SC.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_QID
@@ -1127,7 +1127,7 @@ namespace EvviZo
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
 			DataRow[] items = PsItems();
-			if (m_edit_index < 0 || m_edit_index >= items.Length || !CheckPsInput())
+			if (m_edit_index < 0 || m_edit_index >= items.Length)
 			{
 				return;
 			}
@@ -1140,12 +1140,10 @@ namespace EvviZo
 		// The chosen medicine's page of the medicine database.
 		private void btn_detail_Click(object sender, EventArgs e)
 		{
-			if (m_dr_selected == null || !m_dr_selected.Table.Columns.Contains(KarteText.ColDbNo))
+			if (m_dr_selected != null && m_dr_selected.Table.Columns.Contains(KarteText.ColDbNo))
 			{
-				MessageBox.Show("薬品を選択してください。", "薬品の詳細", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
+				new DialogEkarteMedicalDB_Web(Conversions.ToString(m_dr_selected[KarteText.ColDbNo])).ShowDialog(this);
 			}
-			new DialogEkarteMedicalDB_Web(Conversions.ToString(m_dr_selected[KarteText.ColDbNo])).ShowDialog(this);
 		}
 
 		private void cbbx_amount2_KeyPress(object sender, KeyPressEventArgs e)
@@ -1268,23 +1266,19 @@ namespace EvviZo
 				{
 					sql_con.Open();
 					SqlCommand sql_cmd = sql_con.CreateCommand();
-					sql_cmd.CommandText = "SELECT * FROM " + global::w.ac.o + " WHERE " + COL_HISTORY_ID + " = (SELECT TOP 1 p." + COL_HISTORY_ID + " FROM " + global::w.ac.o + " AS p" + KarteText.SqlInnerJoin + global::w.ac.TBL_CONSULT_HISTORY + " AS h ON p." + COL_HISTORY_ID + " = h." + COL_HISTORY_ID + " WHERE h.pet_id = @pet_id AND h.consult_date < @consult_date ORDER BY h.consult_date DESC)";
+					string id = (string)global::g.kk.ahax();
+					sql_cmd.CommandText = "SELECT * FROM " + global::w.ac.o + " WHERE " + id + " = (SELECT TOP 1 p." + id + " FROM " + global::w.ac.o + " AS p" + KarteText.SqlInnerJoin + global::w.ac.TBL_CONSULT_HISTORY + " AS h ON p." + id + " = h." + id + " WHERE h.gairai_id = @pet_id AND h.consult_day < @consult_day ORDER BY h.consult_day DESC)";
 					sql_cmd.Parameters.AddWithValue("@pet_id", m_ConsultBasicForm.w);
-					sql_cmd.Parameters.AddWithValue("@consult_date", m_PetID);
+					sql_cmd.Parameters.AddWithValue("@consult_day", m_PetID);
 					m_dtLastPs.Load(sql_cmd.ExecuteReader());
 				}
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("前回の処方を読み込めませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message);
 				return;
 			}
-			if (m_dtLastPs.Rows.Count == 0)
-			{
-				MessageBox.Show("前回の処方はありません。", "前回処方", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-				return;
-			}
-			if (PsItems().Length > 0)
+			if (m_dtLastPs.Rows.Count > 0 && PsItems().Length > 0)
 			{
 				DialogEkarteLastDo dlg = new DialogEkarteLastDo(DialogEkarteLastDo.DispMode.Prescription);
 				if (dlg.ShowDialog(this) != DialogResult.OK)
@@ -1431,10 +1425,6 @@ namespace EvviZo
 		// The input becomes a new item at the end of the consult's prescription.
 		private void btn_add_Click(object sender, EventArgs e)
 		{
-			if (!CheckPsInput())
-			{
-				return;
-			}
 			DataRow dr = m_dtPsItems.NewRow();
 			StorePsInput(dr);
 			dr[(string)global::g.kk.anrh()] = PsItems().Length + 1;
@@ -1516,13 +1506,7 @@ namespace EvviZo
 		// The items of the pet's set, after the present ones.
 		private void AddPsSet(int set_no)
 		{
-			DataRow[] rows = m_dtPsSet.Columns.Count == 0 ? new DataRow[0] : m_dtPsSet.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no));
-			if (rows.Length == 0)
-			{
-				MessageBox.Show("処方セット" + Conversions.ToString(set_no) + "は登録されていません。", "処方セット", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-				return;
-			}
-			AddPsRows(rows);
+			AddPsRows(m_dtPsSet.Select((string)global::g.kk.ypc() + Conversions.ToString(set_no)));
 		}
 
 		private void AddPsRows(DataRow[] rows)

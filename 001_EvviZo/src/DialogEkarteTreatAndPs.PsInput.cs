@@ -15,8 +15,6 @@ namespace EvviZo
 	/// </summary>
 	public partial class DialogEkarteTreatAndPs
 	{
-		private const string COL_HISTORY_ID = "history_id";
-
 		private RadioButton[] UnitButtons()
 		{
 			return new RadioButton[] { rbtn_unit_mg, rbtn_unit_ml, rbtn_unit_tablet, rbtn_unit_packet, rbtn_unit_count, rbtn_unit_TANNI, rbtn_unit_drop, rbtn_unit_user };
@@ -97,22 +95,10 @@ namespace EvviZo
 			btn_add.Visible = !m_edit_mode;
 			btn_edit.Visible = m_edit_mode;
 			btn_edit_cancel.Visible = m_edit_mode;
-			lbl_msg.Text = m_edit_mode ? "処方" + Conversions.ToString(m_edit_index + 1) + "を編集しています。" : "";
 			if (!m_edit_mode)
 			{
 				m_edit_index = -1;
 			}
-		}
-
-		private bool CheckPsInput()
-		{
-			if (tbx_name.Text.Trim() == "")
-			{
-				MessageBox.Show("薬品名を入力してください。", "処方", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				tbx_name.Focus();
-				return false;
-			}
-			return true;
 		}
 
 		// Writes the input into the item's columns.
@@ -236,7 +222,7 @@ namespace EvviZo
 			m_dtPsItems = new DataTable();
 			try
 			{
-				using (SqlDataAdapter da = new SqlDataAdapter("SELECT * FROM " + global::w.ac.o + " WHERE " + COL_HISTORY_ID + " = @history_id", global::w.ac.Q))
+				using (SqlDataAdapter da = new SqlDataAdapter("SELECT * FROM " + global::w.ac.o + " WHERE " + (string)global::g.kk.ahax() + " = @history_id", global::w.ac.Q))
 				{
 					da.SelectCommand.Parameters.AddWithValue("@history_id", m_consult_id);
 					da.Fill(m_dtPsItems);
@@ -244,7 +230,7 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("処方を読み込めませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message);
 			}
 		}
 
@@ -257,14 +243,14 @@ namespace EvviZo
 				{
 					sql_con.Open();
 					SqlCommand sql_cmd = sql_con.CreateCommand();
-					sql_cmd.CommandText = "SELECT " + KarteText.ColLastDoText + " FROM " + global::w.ac.TBL_KARTE + " WHERE " + COL_HISTORY_ID + " = @history_id";
+					sql_cmd.CommandText = "SELECT " + KarteText.ColLastDoText + " FROM " + global::w.ac.TBL_KARTE + " WHERE " + (string)global::g.kk.ahax() + " = @history_id";
 					sql_cmd.Parameters.AddWithValue("@history_id", m_consult_id);
 					tbx_treat.Text = Conversions.ToString(sql_cmd.ExecuteScalar());
 				}
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("処置を読み込めませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message);
 			}
 		}
 
@@ -273,10 +259,10 @@ namespace EvviZo
 			sql_cmd.Parameters.Clear();
 			sql_cmd.Parameters.AddWithValue("@history_id", consult_id);
 			sql_cmd.Parameters.AddWithValue("@treat_text", tbx_treat.Text);
-			sql_cmd.CommandText = "UPDATE " + global::w.ac.TBL_KARTE + " SET " + KarteText.ColLastDoText + " = @treat_text WHERE " + COL_HISTORY_ID + " = @history_id";
+			sql_cmd.CommandText = "UPDATE " + global::w.ac.TBL_KARTE + " SET " + KarteText.ColLastDoText + " = @treat_text WHERE " + (string)global::g.kk.ahax() + " = @history_id";
 			if (sql_cmd.ExecuteNonQuery() == 0)
 			{
-				sql_cmd.CommandText = "INSERT INTO " + global::w.ac.TBL_KARTE + " (" + COL_HISTORY_ID + ", " + KarteText.ColLastDoText + ") VALUES (@history_id, @treat_text)";
+				sql_cmd.CommandText = "INSERT INTO " + global::w.ac.TBL_KARTE + " (" + (string)global::g.kk.ahax() + ", " + KarteText.ColLastDoText + ") VALUES (@history_id, @treat_text)";
 				sql_cmd.ExecuteNonQuery();
 			}
 			sql_cmd.Parameters.Clear();

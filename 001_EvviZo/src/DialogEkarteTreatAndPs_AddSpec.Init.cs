@@ -220,19 +220,13 @@ namespace EvviZo
 			this.ResumeLayout(false);
 		}
 
-		// A fee item is added with the count entered (a whole number from 1); a set is added as it is.
+		// A fee item is added with the count entered (an emptied count is refilled as it is left); a set is
+		// added as it is.
 		private void btn_yes_Click(object sender, EventArgs e)
 		{
 			if (cbbx_count.Enabled)
 			{
-				int count;
-				if (!int.TryParse(cbbx_count.Text.Trim(), out count) || count < 1)
-				{
-					MessageBox.Show("数量は1以上の整数で入力してください。", _consult_type, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-					cbbx_count.Focus();
-					return;
-				}
-				spec_count = count;
+				spec_count = Conversions.ToInteger(cbbx_count.Text);
 			}
 			DialogResult = System.Windows.Forms.DialogResult.Yes;
 			Close();

@@ -1,6 +1,5 @@
 using System.Collections.Generic;
 using System.Data;
-using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic;
 using System;
 using C1.Win.C1FlexGrid;
@@ -98,21 +97,13 @@ namespace EvviZo
 
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
-			string name = tbx_ps_set_name.Text.Trim();
-			if (name == "")
-			{
-				MessageBox.Show("セット名を入力してください。", "処方セットの登録", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				tbx_ps_set_name.Focus();
-				return;
-			}
-			m_ps_set_name = name;
+			m_ps_set_name = tbx_ps_set_name.Text;
 			DialogResult = DialogResult.OK;
 		}
 
-		// The set's present name to change, under the set's number.
+		// The set's present name to change.
 		private void DialogPsSetName_Load(object sender, EventArgs e)
 		{
-			lbl_msg.Text = "今の処方を処方セット" + Conversions.ToString(m_ps_set_no) + "に登録します。";
 			tbx_ps_set_name.Text = m_ps_set_name;
 		}
 

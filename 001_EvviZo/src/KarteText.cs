@@ -3,9 +3,8 @@ namespace EvviZo
 	/// <summary>
 	/// The readable SQL and text table of the karte's item list (UserCtrlEkarteItemList): the SQL pieces its
 	/// queries join (item master a joined to its special symbols b; the pet's info i joined to the pet p; the
-	/// karte's treatment k joined to its consult h; the items of the pet's prescription set), the columns its
-	/// tables and grids are read by (the in-house medicines' name and database number among them), its filters
-	/// and its message.
+	/// karte's treatment k joined to its consult h), the columns its tables and grids are read by (the in-house
+	/// medicines' name and database number among them), its filters and its message.
 	/// </summary>
 	internal static class KarteText
 	{
@@ -25,8 +24,8 @@ namespace EvviZo
 		internal const string FilterSpecDefault = " AND reserve_number > 0";
 		internal const string MsgPetDataError = "ペット情報を読み込めませんでした。";
 		internal const string NumberMark = "※";
-		internal const string SqlAndConsultDate = " AND h.consult_date < '";
-		internal const string SqlAndPetId = " AND h.pet_id = ";
+		internal const string SqlAndConsultDate = " AND h.consult_day < '";
+		internal const string SqlAndPetId = " AND h.gairai_id = ";
 		internal const string SqlCloseParen = ")";
 		internal const string SqlConsultDateClose = "'";
 		internal const string SqlFrom = " FROM ";
@@ -36,15 +35,13 @@ namespace EvviZo
 		internal const string SqlJoinWhereMidCateIn = " AS b ON a.item_id = b.sub_cate WHERE a.mid_cate IN (";
 		internal const string SqlKarteAlias = " AS k";
 		internal const string SqlLastDoCondition = " WHERE k.treat_text <> ''";
-		internal const string SqlLastDoOrderBy = " ORDER BY h.consult_date DESC";
+		internal const string SqlLastDoOrderBy = " ORDER BY h.consult_day DESC";
 		internal const string SqlLastDoSelect = "SELECT TOP 1 k.treat_text";
 		internal const string SqlListSeparator = ",";
 		internal const string SqlPetCondition = " WHERE p.del_flg = 0";
 		internal const string SqlPetInfoAlias = " AS i";
 		internal const string SqlPetJoinOn = " AS p ON i.pet_id = p.pet_id";
 		internal const string SqlPetOrderBy = " ORDER BY i.pet_id";
-		internal const string SqlPsSetItemsOfSet = " WHERE ps_set_id IN (SELECT ps_set_id FROM ";
-		internal const string SqlPsSetOfPet = " WHERE pet_id = @pet_id AND set_no = @set_no)";
 		internal const string SqlRpreTail = " ORDER BY disp_number";
 		internal const string SqlSelectFrom = "SELECT * FROM ";
 		internal const string SqlWhereMidCateIn = " WHERE mid_cate IN (";

@@ -250,7 +250,7 @@ namespace EvviZo
 			this.rbtn_admin_IMRenamed.Name = "rbtn_admin_IMRenamed";
 			this.rbtn_admin_IMRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IMRenamed.TabIndex = 22;
-			this.rbtn_admin_IMRenamed.Text = "筋注";
+			this.rbtn_admin_IMRenamed.Text = "IM";
 			this.rbtn_admin_IMRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_IVRenamed
@@ -259,7 +259,7 @@ namespace EvviZo
 			this.rbtn_admin_IVRenamed.Name = "rbtn_admin_IVRenamed";
 			this.rbtn_admin_IVRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_IVRenamed.TabIndex = 23;
-			this.rbtn_admin_IVRenamed.Text = "静注";
+			this.rbtn_admin_IVRenamed.Text = "IV";
 			this.rbtn_admin_IVRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_SCRenamed
@@ -268,7 +268,7 @@ namespace EvviZo
 			this.rbtn_admin_SCRenamed.Name = "rbtn_admin_SCRenamed";
 			this.rbtn_admin_SCRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_SCRenamed.TabIndex = 24;
-			this.rbtn_admin_SCRenamed.Text = "皮下注";
+			this.rbtn_admin_SCRenamed.Text = "SC";
 			this.rbtn_admin_SCRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_userRenamed
@@ -295,7 +295,7 @@ namespace EvviZo
 			this.rbtn_admin_rectumRenamed.Name = "rbtn_admin_rectumRenamed";
 			this.rbtn_admin_rectumRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_rectumRenamed.TabIndex = 27;
-			this.rbtn_admin_rectumRenamed.Text = "直腸内";
+			this.rbtn_admin_rectumRenamed.Text = "直腸";
 			this.rbtn_admin_rectumRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_inhalantRenamed
@@ -322,7 +322,7 @@ namespace EvviZo
 			this.rbtn_admin_foreskinRenamed.Name = "rbtn_admin_foreskinRenamed";
 			this.rbtn_admin_foreskinRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_foreskinRenamed.TabIndex = 30;
-			this.rbtn_admin_foreskinRenamed.Text = "包皮内";
+			this.rbtn_admin_foreskinRenamed.Text = "包皮";
 			this.rbtn_admin_foreskinRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_vaginaRenamed
@@ -331,7 +331,7 @@ namespace EvviZo
 			this.rbtn_admin_vaginaRenamed.Name = "rbtn_admin_vaginaRenamed";
 			this.rbtn_admin_vaginaRenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_vaginaRenamed.TabIndex = 31;
-			this.rbtn_admin_vaginaRenamed.Text = "膣内";
+			this.rbtn_admin_vaginaRenamed.Text = "膣";
 			this.rbtn_admin_vaginaRenamed.UseVisualStyleBackColor = true;
 			//
 			// rbtn_admin_externalRenamed
@@ -367,7 +367,7 @@ namespace EvviZo
 			this.rbtn_admin_PORenamed.Name = "rbtn_admin_PORenamed";
 			this.rbtn_admin_PORenamed.Size = new System.Drawing.Size(120, 20);
 			this.rbtn_admin_PORenamed.TabIndex = 35;
-			this.rbtn_admin_PORenamed.Text = "経口";
+			this.rbtn_admin_PORenamed.Text = "PO";
 			this.rbtn_admin_PORenamed.UseVisualStyleBackColor = true;
 			//
 			// tbx_admin_userRenamed
@@ -726,13 +726,6 @@ namespace EvviZo
 		// The medicine entered (name, amount and unit, how it is given) goes into the box as one line.
 		private void Button_admin_Click(object sender, EventArgs e)
 		{
-			string name = tbx_medicine_name.Text.Trim();
-			if (name == "")
-			{
-				MessageBox.Show("薬品名を入力してください。", "処方の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				tbx_medicine_name.Focus();
-				return;
-			}
 			string amount = tbx_medicine_amount1.Text.Trim();
 			string fraction = cbbx_medicine_amount2.Text.Trim();
 			if (fraction != "")
@@ -743,7 +736,7 @@ namespace EvviZo
 			{
 				amount += checked_text(unit_buttons(), rbtn_unit_user, tbx_medicine_unit_user);
 			}
-			string line = name;
+			string line = tbx_medicine_name.Text.Trim();
 			foreach (string part in new string[] { amount, checked_text(admin_buttons(), rbtn_admin_user, tbx_admin_user) })
 			{
 				if (part != "")
@@ -813,12 +806,10 @@ namespace EvviZo
 		private void lbl_medicine_zoom_Clicked(object sender, EventArgs e)
 		{
 			DataRow dr = selected_medicine();
-			if (dr == null || !dr.Table.Columns.Contains(KarteText.ColDbNo))
+			if (dr != null && dr.Table.Columns.Contains(KarteText.ColDbNo))
 			{
-				MessageBox.Show("薬品を選択してください。", "薬品の詳細", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
+				new DialogEkarteMedicalDB_Web(Convert.ToString(dr[KarteText.ColDbNo])).ShowDialog(this);
 			}
-			new DialogEkarteMedicalDB_Web(Convert.ToString(dr[KarteText.ColDbNo])).ShowDialog(this);
 		}
 
 		// Every medicine again: the search, efficacy and type are cleared.
@@ -1073,35 +1064,27 @@ namespace EvviZo
 			m_BtnUndo.Enabled = true;
 		}
 
-		// The pet's prescription set (as the treatment dialog saves it) goes into the box, a line an item.
+		// The pet's prescription set, read as the treatment dialog's LoadPsSetData reads the sets, goes into
+		// the box, a line an item.
 		private void insert_ps_set(int set_no)
 		{
 			DataTable dtbl = new DataTable();
 			try
 			{
-				using (SqlConnection conn = new SqlConnection(ModuleGlobal.gCON_DB_MAIN))
+				string sql = (string)global::g.kk.ypv() + global::w.ac.ob + (string)global::g.kk.ypw() + (string)global::g.kk.you() + global::w.ac.i + (string)global::g.kk.ypx()
+					+ (string)global::g.kk.ypy() + (string)global::g.kk.ypz() + m_PetId.ToString() + (string)global::g.kk.yqa();
+				using (SqlDataAdapter adapter = new SqlDataAdapter(sql, ModuleGlobal.gCON_DB_MAIN))
 				{
-					conn.Open();
-					SqlCommand cmd = conn.CreateCommand();
-					cmd.CommandText = KarteText.SqlSelectFrom + global::w.ac.i + KarteText.SqlPsSetItemsOfSet + global::w.ac.ob + KarteText.SqlPsSetOfPet;
-					cmd.Parameters.AddWithValue("@pet_id", m_PetId);
-					cmd.Parameters.AddWithValue("@set_no", set_no);
-					dtbl.Load(cmd.ExecuteReader());
+					adapter.Fill(dtbl);
 				}
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("処方セットを読み込めませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
-			if (dtbl.Rows.Count == 0)
-			{
-				MessageBox.Show("処方セット" + set_no.ToString() + "は登録されていません。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show((string)global::g.kk.yqb() + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
 			StringBuilder text = new StringBuilder();
-			string order = (string)global::g.kk.anrh();
-			foreach (DataRow dr in dtbl.Select(null, dtbl.Columns.Contains(order) ? order : null))
+			foreach (DataRow dr in dtbl.Select((string)global::g.kk.ypc() + set_no.ToString()))
 			{
 				List<string> parts = new List<string>();
 				foreach (object column in new object[] { global::g.kk.ahbq(), global::g.kk.ahbr(), global::g.kk.ahbs(), global::g.kk.ahbt(), global::g.kk.ahcc(), global::g.kk.ahcf() })
@@ -1114,7 +1097,10 @@ namespace EvviZo
 				}
 				text.Append(string.Join(" ", parts.ToArray())).Append("\r\n");
 			}
-			insert_text(text.ToString());
+			if (text.Length > 0)
+			{
+				insert_text(text.ToString());
+			}
 		}
 	}
 }

@@ -24,7 +24,7 @@ namespace EvviZo
 		internal static void ShowCaret(TextBox tbx, Point position)
 		{
 			tbx.HideSelection = false;
-			tbx.SelectionStart = tbx.GetCharIndexFromPosition(position);
+			tbx.SelectionStart = System.Math.Max(0, tbx.GetCharIndexFromPosition(position));
 		}
 
 		// DialogEkarteMedicalMemo.cs:454

@@ -105,7 +105,6 @@ namespace EvviZo.Tests.Jobs
 			List<Exception> stops = Reflect.ShowDialogWorked(host, () =>
 			{
 				treat.SelectionStart = treat.Text.Length;
-				list.btn_medicine_add.PerformClick();
 				list.tbx_medicine_name.Text = "アモキシシリン";
 				list.tbx_medicine_amount1.Text = "01";
 				list.cbbx_medicine_amount2.Text = "1/2";
@@ -117,10 +116,25 @@ namespace EvviZo.Tests.Jobs
 			}, out seen);
 
 			Assert.Empty(stops);
-			// The in-house medicines are read at w.ac as the list loads; then the name is asked for.
-			Assert.Equal(new[] { Reflect.WacStop, "薬品名を入力してください。" }, Messages(seen));
-			Assert.Equal("皮下点滴\r\nアモキシシリン 1 1/2錠 経口\r\n", written);
+			// The in-house medicines are read at w.ac as the list loads.
+			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
+			Assert.Equal("皮下点滴\r\nアモキシシリン 1 1/2錠 PO\r\n", written);
 			Assert.Equal("皮下点滴\r\n", treat.Text);
+		}
+
+		// A double-click on an item grid before anything is typed marks the treatment box it writes into.
+		[Fact]
+		public void ItemGridDoubleClickOnAnEmptyTreatmentMarksTheBox()
+		{
+			Form host = new Form();
+			TextBox treat = new TextBox { Multiline = true };
+			UserCtrlEkarteItemList list = new UserCtrlEkarteItemList(7, "2027/02/10", treat, new Button(), new Button());
+			host.Controls.AddRange(new Control[] { treat, list });
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(host, () => Reflect.Call(list.c1fg_treat, "OnDoubleClick", EventArgs.Empty), out seen);
+
+			Assert.Empty(stops);
+			Assert.Equal(System.Drawing.Color.LemonChiffon, treat.BackColor);
 		}
 
 		// The count asked when a fee item is added to the spec (AddSpec of the treatment dialog).
@@ -133,20 +147,19 @@ namespace EvviZo.Tests.Jobs
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
 				item = dialog.lbl_ryokin_no.Text + " " + dialog.lbl_ryokin_name.Text;
-				dialog.cbbx_count.Text = "0";
-				dialog.btn_yes.PerformClick();
 				dialog.cbbx_count.Text = "3";
 				dialog.btn_yes.PerformClick();
 			}, out seen);
 
 			Assert.Empty(stops);
 			Assert.Equal("1201 皮下注射", item);
-			Assert.Equal(new[] { "数量は1以上の整数で入力してください。" }, Messages(seen));
+			Assert.Empty(Messages(seen));
 			Assert.Equal(DialogResult.Yes, dialog.DialogResult);
 			Assert.Equal(3, dialog.cxh);
 		}
 
-		// The name asked when the prescription is kept as set 2 (SavePsSet of the treatment dialog).
+		// The name asked when the prescription is kept as set 2 (SavePsSet of the treatment dialog): the set's
+		// present name is offered, and the name typed is handed back.
 		[Fact]
 		public void PsSetNameHandsBackTheName()
 		{
@@ -155,50 +168,39 @@ namespace EvviZo.Tests.Jobs
 			List<Form> seen;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
-				shown = dialog.lbl_msg.Text + "|" + dialog.tbx_ps_set_name.Text;
-				dialog.tbx_ps_set_name.Text = " ";
-				dialog.btn_ok.PerformClick();
-				dialog.tbx_ps_set_name.Text = " 咳止め ";
+				shown = dialog.tbx_ps_set_name.Text;
+				dialog.tbx_ps_set_name.Text = "咳止め";
 				dialog.btn_ok.PerformClick();
 			}, out seen);
 
 			Assert.Empty(stops);
-			Assert.Equal("今の処方を処方セット2に登録します。|セット2", shown);
-			Assert.Equal(new[] { "セット名を入力してください。" }, Messages(seen));
+			Assert.Equal("セット2", shown);
+			Assert.Empty(Messages(seen));
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
 			Assert.Equal("咳止め", dialog.gxf);
 		}
 
-		// The sets checked are deleted after a confirmation, up to w.ac; OK waits for a checked set.
+		// The sets checked are deleted by SavePsSet's statement, up to w.ac; OK waits for a checked set.
 		[Fact]
 		public void PsSetsCheckedAreDeletedUpToTheSettings()
 		{
 			DataTable sets = new DataTable();
-			sets.Columns.Add("pet_id", typeof(int));
+			sets.Columns.Add((string)global::g.kk.yha(), typeof(int));
 			sets.Rows.Add(7);
 			DialogEkartePsSetDel dialog = new DialogEkartePsSetDel(sets);
 			bool offFirst = true;
-			List<Form> seen = null;
-			List<Exception> stops = Reflect.Stops(() =>
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
-				dialog.Shown += (s, e) =>
-				{
-					offFirst = dialog.btn_ok.Enabled;
-					dialog.cbx_ps_set1.Checked = true;
-					dialog.cbx_ps_set3.Checked = true;
-					dialog.btn_ok.PerformClick();
-				};
-				using (ModalCloser closer = new ModalCloser())
-				{
-					closer.OnSeen = f => { if (f.GetType().Name == "MessageBoxForm" && f.Text == "処方セットの削除") f.DialogResult = DialogResult.Yes; };
-					dialog.ShowDialog();
-					seen = closer.Seen;
-				}
-			});
+				offFirst = dialog.btn_ok.Enabled;
+				dialog.cbx_ps_set1.Checked = true;
+				dialog.cbx_ps_set3.Checked = true;
+				dialog.btn_ok.PerformClick();
+			}, out seen);
 
 			Assert.Empty(stops);
 			Assert.False(offFirst);
-			Assert.Equal(new[] { "選択した処方セットを削除しますか？", "処方セットを削除できませんでした。" + Reflect.WacStop }, Messages(seen));
+			Assert.Equal(new[] { (string)global::g.kk.ayca() + Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
 
