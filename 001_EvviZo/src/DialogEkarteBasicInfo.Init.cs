@@ -133,7 +133,6 @@ namespace EvviZo
 
 		// The pet's basic information, history and allergies as the karte shows them: a loaded record is
 		// edited, none is added (the karte passes no row then).
-		private const string COL_PET_ID = "pet_id";
 		private const string COL_BASIC_INFO = "basic_info";
 		private const string COL_ANAMNESIS = "anamnesis";
 		private const string COL_ALLERGY = "allergy";
@@ -148,12 +147,6 @@ namespace EvviZo
 
 		private void btn_add_Click(object sender, EventArgs e)
 		{
-			if (tbx_basic_info.Text.Trim() == "" && tbx_anamnesis.Text.Trim() == "" && tbx_allergy.Text.Trim() == "")
-			{
-				MessageBox.Show("基本情報・既往歴・アレルギーのいずれかを入力してください。", "基本情報の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				tbx_basic_info.Focus();
-				return;
-			}
 			if (SaveBasicInfo(true))
 			{
 				DialogResult = System.Windows.Forms.DialogResult.OK;
@@ -184,11 +177,11 @@ namespace EvviZo
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					if (add)
 					{
-						command.CommandText = "INSERT INTO " + global::w.ac.Z + " (" + COL_PET_ID + ", " + COL_BASIC_INFO + ", " + COL_ANAMNESIS + ", " + COL_ALLERGY + ", " + (string)global::g.kk.anxk() + ") VALUES (@pet_id, @basic_info, @anamnesis, @allergy, @updated)";
+						command.CommandText = "INSERT INTO " + global::w.ac.Z + " (" + (string)global::g.kk.yha() + ", " + COL_BASIC_INFO + ", " + COL_ANAMNESIS + ", " + COL_ALLERGY + ", " + (string)global::g.kk.anxk() + ") VALUES (@pet_id, @basic_info, @anamnesis, @allergy, @updated)";
 					}
 					else
 					{
-						command.CommandText = "UPDATE " + global::w.ac.Z + " SET " + COL_BASIC_INFO + " = @basic_info, " + COL_ANAMNESIS + " = @anamnesis, " + COL_ALLERGY + " = @allergy, " + (string)global::g.kk.anxk() + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+						command.CommandText = "UPDATE " + global::w.ac.Z + " SET " + COL_BASIC_INFO + " = @basic_info, " + COL_ANAMNESIS + " = @anamnesis, " + COL_ALLERGY + " = @allergy, " + (string)global::g.kk.anxk() + " = @updated" + (string)global::g.kk.ypz() + "@pet_id" + (string)global::g.kk.yqa();
 					}
 					command.Parameters.AddWithValue("@pet_id", mycurPetNumId);
 					command.Parameters.AddWithValue("@basic_info", tbx_basic_info.Text);
@@ -200,7 +193,7 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("基本情報を保存できませんでした。" + ex.Message, "基本情報", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message);
 				return false;
 			}
 			return true;

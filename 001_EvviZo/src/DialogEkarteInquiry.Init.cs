@@ -113,7 +113,6 @@ namespace EvviZo
 
 		// The pet's inquiry (問診) as the karte shows it: a loaded record is edited, none is added (the
 		// karte passes no row then).
-		private const string COL_PET_ID = "pet_id";
 		private const string COL_INQUIRY = "inquiry";
 
 		private void btn_edit_Click(object sender, EventArgs e)
@@ -126,12 +125,6 @@ namespace EvviZo
 
 		private void btn_add_Click(object sender, EventArgs e)
 		{
-			if (tbx_inquiry.Text.Trim() == "")
-			{
-				MessageBox.Show("問診を入力してください。", "問診の追加", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				tbx_inquiry.Focus();
-				return;
-			}
 			if (SaveInquiry(true))
 			{
 				DialogResult = DialogResult.OK;
@@ -176,11 +169,11 @@ namespace EvviZo
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					if (add)
 					{
-						command.CommandText = "INSERT INTO " + global::w.ac.I + " (" + COL_PET_ID + ", " + COL_INQUIRY + ", " + (string)global::g.kk.anxd() + ") VALUES (@pet_id, @inquiry, @updated)";
+						command.CommandText = "INSERT INTO " + global::w.ac.I + " (" + (string)global::g.kk.yha() + ", " + COL_INQUIRY + ", " + (string)global::g.kk.anxd() + ") VALUES (@pet_id, @inquiry, @updated)";
 					}
 					else
 					{
-						command.CommandText = "UPDATE " + global::w.ac.I + " SET " + COL_INQUIRY + " = @inquiry, " + (string)global::g.kk.anxd() + " = @updated WHERE " + COL_PET_ID + " = @pet_id";
+						command.CommandText = "UPDATE " + global::w.ac.I + " SET " + COL_INQUIRY + " = @inquiry, " + (string)global::g.kk.anxd() + " = @updated" + (string)global::g.kk.ypz() + "@pet_id" + (string)global::g.kk.yqa();
 					}
 					command.Parameters.AddWithValue("@pet_id", pet_id);
 					command.Parameters.AddWithValue("@inquiry", tbx_inquiry.Text);
@@ -190,7 +183,7 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("問診を保存できませんでした。" + ex.Message, "問診", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message);
 				return false;
 			}
 			return true;

@@ -118,39 +118,9 @@ namespace EvviZo
 			DialogResult = DialogResult.OK;
 		}
 
-		// Asks how the last entry of the box the mode names goes in: over the present text (the
-		// default), or inserted at the caret.
+		// The last entry goes over the present text (the default), or is inserted at the caret.
 		private void DialogEkarteLastDo_Load(object sender, EventArgs e)
 		{
-			string target;
-			switch (_dispMode)
-			{
-				case DispMode.Memo:
-					target = "メモ";
-					break;
-				case DispMode.Treat:
-					target = "処置";
-					break;
-				case DispMode.Prescription:
-					target = "処方";
-					break;
-				case DispMode.SOAP_Subject:
-					target = "S（主観）";
-					break;
-				case DispMode.SOAP_Objective:
-					target = "O（客観）";
-					break;
-				case DispMode.SOAP_Assessment:
-					target = "A（評価）";
-					break;
-				case DispMode.SOAP_Plan:
-					target = "P（計画）";
-					break;
-				default:
-					target = "SOAP";
-					break;
-			}
-			lbl_msg.Text = "前回の" + target + "を入力します。今の入力をどうしますか？";
 			rbtn_new.Checked = !InsertMode;
 			rbtn_insert.Checked = InsertMode;
 		}

@@ -965,7 +965,7 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("前回のメモを読み込めませんでした。\r\n" + ex.Message, modMain.MESSAGE_CAPTION_4, MessageBoxButtons.OK, MessageBoxIcon.Warning);
+				MessageBox.Show(ex.Message, modMain.MESSAGE_CAPTION_4, MessageBoxButtons.OK, MessageBoxIcon.Warning);
 				return;
 			}
 			DataRow last = null;
@@ -978,7 +978,6 @@ namespace EvviZo
 			}
 			if (last == null)
 			{
-				MessageBox.Show("前回のメモはありません。", modMain.MESSAGE_CAPTION_1, MessageBoxButtons.OK, MessageBoxIcon.Information);
 				return;
 			}
 			if (Operators.CompareString(tbx_memo.Text, "", false) != 0)
@@ -1002,11 +1001,6 @@ namespace EvviZo
 		// The chosen medicine with its amount, unit and route goes into the memo.
 		private void btn_medicine_add_Click(object sender, EventArgs e)
 		{
-			if (Operators.CompareString(tbx_medicine_name.Text.Trim(), "", false) == 0)
-			{
-				MessageBox.Show("薬剤を選択してください。", modMain.MESSAGE_CAPTION_1, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
 			string entry = tbx_medicine_name.Text.Trim() + " " + tbx_medicine_amount1.Text + cbbx_medicine_amount2.Text
 				+ DialogEkarteSOAPAddEdit.CheckedCaption(pnl_medicine_amount_unit, tbx_medicine_unit_user) + " " + DialogEkarteSOAPAddEdit.CheckedCaption(pnl_admin_method, tbx_admin_user);
 			InsertText(entry.Trim());
@@ -1047,12 +1041,7 @@ namespace EvviZo
 		private void btn_medicine_detail_Click(object sender, EventArgs e)
 		{
 			DataRow row = SelectedMedicine();
-			if (row == null)
-			{
-				MessageBox.Show("薬剤を選択してください。", modMain.MESSAGE_CAPTION_1, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
-			string code = row.Table.Columns.Contains(modMain.MEDICINE_CODE) ? Conversions.ToString(row[modMain.MEDICINE_CODE]) : "";
+			string code = row != null && row.Table.Columns.Contains(modMain.MEDICINE_CODE) ? Conversions.ToString(row[modMain.MEDICINE_CODE]) : "";
 			using (DialogEkarteMedicalDB_Web dialog = new DialogEkarteMedicalDB_Web(code))
 			{
 				dialog.ShowDialog(this);

@@ -517,34 +517,22 @@ namespace EvviZo
 			select_consult_day((Button)sender);
 		}
 
-		// The chosen record is deleted (delete_medical_record asks the licence and the user first).
+		// The chosen record (none: -1, which delete_medical_record finds no record by) is deleted
+		// (delete_medical_record asks the licence and the user first).
 		private void btn_consult_del_Click(object sender, EventArgs e)
 		{
 			System.Data.DataRow row = selected_record();
-			if (row == null)
-			{
-				MessageBox.Show("削除する記録を選択してください。", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
-			delete_medical_record(Conversions.ToInteger(row[0]));
+			delete_medical_record(row != null ? Conversions.ToInteger(row[0]) : -1);
 		}
 
-		// The time is written as hours and minutes; what is no time is told.
+		// A time is written as hours and minutes.
 		private void c1tbx_time_Leave(object sender, EventArgs e)
 		{
-			string text = c1tbx_time.Text.Trim();
-			if (Operators.CompareString(text, "", false) == 0)
-			{
-				return;
-			}
 			DateTime time;
-			if (!DateTime.TryParse(text, out time))
+			if (DateTime.TryParse(c1tbx_time.Text, out time))
 			{
-				MessageBox.Show("時刻を正しく入力してください。(例: " + DateTime.Now.ToString("HH:mm") + ")", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				c1tbx_time.Focus();
-				return;
+				c1tbx_time.Text = time.ToString("HH:mm");
 			}
-			c1tbx_time.Text = time.ToString("HH:mm");
 		}
 
 		private void c1tbx_time_Enter(object sender, EventArgs e)
@@ -559,12 +547,10 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (this.edit_row == null)
+			if (this.edit_row != null)
 			{
-				MessageBox.Show("編集する記録を選択してください。", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
+				save_medical_record(this.edit_row);
 			}
-			save_medical_record(this.edit_row);
 		}
 
 		private void btn_now_Click(object sender, EventArgs e)
@@ -622,14 +608,8 @@ namespace EvviZo
 			c1fg_term_list_BeforeDoubleClick(sender, e);
 		}
 
-		// Entries changed and not saved are kept unless the user lets them go.
 		private void c1fg_medical_record_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
 		{
-			if (m_edit_state == 3 && e.NewRange.r1 != c1fg_medical_record.Row
-				&& MessageBox.Show("変更した内容を破棄しますか？", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
-			{
-				e.Cancel = true;
-			}
 		}
 
 		// The chosen record is shown in the entries.
@@ -725,11 +705,6 @@ namespace EvviZo
 		/// <summary>記録を登録する (edit: 編集する記録。無ければ表示中の日の新しい記録)</summary>
 		private void save_medical_record(System.Data.DataRow edit)
 		{
-			if (Operators.CompareString((tbx_text.Text + tbx_bw.Text + tbx_bt.Text + tbx_p_rate.Text + tbx_r_rate.Text).Trim(), "", false) == 0)
-			{
-				MessageBox.Show("記録を入力してください。", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
 			string consult_day = Operators.CompareString(lbl_consult_date.Text, "", false) != 0 ? lbl_consult_date.Text : this.start_date;
 			System.Data.DataTable loaded = this.dt_categories;
 			try

@@ -1321,12 +1321,7 @@ namespace EvviZo
 		private void gr(object sender, EventArgs e)
 		{
 			DataRow row = SelectedMedicine();
-			if (row == null)
-			{
-				MessageBox.Show("薬剤を選択してください。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
-			string code = row.Table.Columns.Contains(global::w.ac.MEDICINE_CODE) ? Conversions.ToString(row[global::w.ac.MEDICINE_CODE]) : "";
+			string code = row != null && row.Table.Columns.Contains(global::w.ac.MEDICINE_CODE) ? Conversions.ToString(row[global::w.ac.MEDICINE_CODE]) : "";
 			using (DialogEkarteMedicalDB_Web dialog = new DialogEkarteMedicalDB_Web(code))
 			{
 				dialog.ShowDialog(this);
@@ -1601,11 +1596,6 @@ namespace EvviZo
 		// The chosen medicine with its amount, unit and route, as one entry.
 		private void AddMedicine()
 		{
-			if (Operators.CompareString(tbx_medicine_name.Text.Trim(), "", false) == 0)
-			{
-				MessageBox.Show("薬剤を選択してください。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
 			string entry = tbx_medicine_name.Text.Trim() + " " + tbx_medicine_amount1.Text + cbbx_medicine_amount2.Text
 				+ CheckedCaption(pnl_medicine_amount_unit, tbx_medicine_unit_user) + " " + CheckedCaption(pnl_admin_method, tbx_admin_user);
 			InsertText(EntryBox(), entry.Trim());
@@ -1708,7 +1698,7 @@ namespace EvviZo
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					command.CommandText = "SELECT TOP 1 subjective, objective, assessment, plan FROM " + global::w.ac.TBL_SOAP
-						+ " WHERE pet_id = @pet_id AND history_id <> @history_id ORDER BY upd_date DESC";
+						+ " WHERE " + (string)global::g.kk.yha() + " = @pet_id AND " + (string)global::g.kk.ahax() + " <> @history_id ORDER BY upd_date DESC";
 					command.Parameters.AddWithValue("@pet_id", _patientId);
 					command.Parameters.AddWithValue("@history_id", _historyId);
 					table.Load(command.ExecuteReader());
@@ -1716,12 +1706,11 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("前回のSOAPを読み込めませんでした。" + ex.Message, "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show((string)global::g.kk.yqb() + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return false;
 			}
 			if (table.Rows.Count == 0)
 			{
-				MessageBox.Show("前回のSOAPはありません。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Information);
 				return false;
 			}
 			DataRow last = table.Rows[0];

@@ -36,7 +36,7 @@ namespace EvviZo
 
 		// The SOAP of the row, to edit.
 		public DialogEkarteSOAPAddEdit(DataRow row)
-			: this(Conversions.ToInteger(row["pet_id"]), Conversions.ToInteger(row["history_id"]))
+			: this(Conversions.ToInteger(row[(string)global::g.kk.yha()]), Conversions.ToInteger(row[(string)global::g.kk.ahax()]))
 		{
 			_sourceRow = row;
 			_soapId = Conversions.ToInteger(row["soap_id"]);
@@ -55,15 +55,10 @@ namespace EvviZo
 			btn_edit.Visible = true;
 		}
 
-		// Saves the SOAP (a new row, or the edited one) and closes with OK; a failure is told and the
+		// Saves the SOAP (a new row, or the edited one) and closes with OK; a failure is shown and the
 		// entry stays open.
 		private void SaveSoap()
 		{
-			if ((tbx_subjective.Text + tbx_objective.Text + tbx_assessment.Text + tbx_plan.Text).Trim() == "")
-			{
-				MessageBox.Show("SOAPを入力してください。", "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return;
-			}
 			try
 			{
 				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
@@ -73,7 +68,7 @@ namespace EvviZo
 					if (_soapId == -1)
 					{
 						command.CommandText = "INSERT INTO " + global::w.ac.TBL_SOAP
-							+ " (history_id, pet_id, subjective, objective, assessment, plan, bw, bt, p_rate, r_rate, doctor_name, upd_date)"
+							+ " (" + (string)global::g.kk.ahax() + ", " + (string)global::g.kk.yha() + ", subjective, objective, assessment, plan, bw, bt, p_rate, r_rate, doctor_name, upd_date)"
 							+ " VALUES (@history_id, @pet_id, @subjective, @objective, @assessment, @plan, @bw, @bt, @p_rate, @r_rate, @doctor_name, @upd_date);"
 							+ " SELECT SCOPE_IDENTITY()";
 					}
@@ -102,7 +97,7 @@ namespace EvviZo
 			}
 			catch (Exception ex)
 			{
-				MessageBox.Show("SOAPを登録できませんでした。" + ex.Message, "SOAP", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message);
 				return;
 			}
 			isEdited = true;

@@ -549,6 +549,7 @@ namespace EvviZo
 			//
 			this.pbx_palette_white.Location = new System.Drawing.Point(118, 1524);
 			this.pbx_palette_white.Name = "pbx_palette_white";
+			this.pbx_palette_white.BackColor = System.Drawing.Color.White;
 			this.pbx_palette_white.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_white.TabStop = false;
 			//
@@ -556,6 +557,7 @@ namespace EvviZo
 			//
 			this.pbx_palette_green.Location = new System.Drawing.Point(224, 1524);
 			this.pbx_palette_green.Name = "pbx_palette_green";
+			this.pbx_palette_green.BackColor = System.Drawing.Color.Green;
 			this.pbx_palette_green.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_green.TabStop = false;
 			//
@@ -563,6 +565,7 @@ namespace EvviZo
 			//
 			this.pbx_palette_yellow.Location = new System.Drawing.Point(330, 1524);
 			this.pbx_palette_yellow.Name = "pbx_palette_yellow";
+			this.pbx_palette_yellow.BackColor = System.Drawing.Color.Yellow;
 			this.pbx_palette_yellow.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_yellow.TabStop = false;
 			//
@@ -570,6 +573,7 @@ namespace EvviZo
 			//
 			this.pbx_palette_black.Location = new System.Drawing.Point(436, 1524);
 			this.pbx_palette_black.Name = "pbx_palette_black";
+			this.pbx_palette_black.BackColor = System.Drawing.Color.Black;
 			this.pbx_palette_black.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_black.TabStop = false;
 			//
@@ -577,6 +581,7 @@ namespace EvviZo
 			//
 			this.pbx_palette_blue.Location = new System.Drawing.Point(542, 1524);
 			this.pbx_palette_blue.Name = "pbx_palette_blue";
+			this.pbx_palette_blue.BackColor = System.Drawing.Color.Blue;
 			this.pbx_palette_blue.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_blue.TabStop = false;
 			//
@@ -584,6 +589,7 @@ namespace EvviZo
 			//
 			this.pbx_palette_red.Location = new System.Drawing.Point(648, 1524);
 			this.pbx_palette_red.Name = "pbx_palette_red";
+			this.pbx_palette_red.BackColor = System.Drawing.Color.Red;
 			this.pbx_palette_red.Size = new System.Drawing.Size(100, 100);
 			this.pbx_palette_red.TabStop = false;
 			//
@@ -1204,11 +1210,6 @@ namespace EvviZo
 		// The chosen schema is drawn on, on the second page.
 		private void btn_p1_next_Click(object sender, EventArgs e)
 		{
-			if (CurrentPanel == null)
-			{
-				MessageBox.Show("シェーマを選択してください。", "シェーマ", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-				return;
-			}
 			Show_Draw_Page();
 		}
 

@@ -241,14 +241,13 @@ namespace EvviZo.Tests.Jobs
 
 			Assert.True(letter.Handled);
 			Assert.Equal("アモキシシリン 2錠 PO", plan);
-			Assert.Contains("前回のSOAPを読み込めませんでした。" + Reflect.WacStop, Messages(seen));
-			Assert.Contains("SOAPを登録できませんでした。" + Reflect.WacStop, Messages(seen));
+			Assert.Equal(new[] { Reflect.WacStop, (string)global::g.kk.yqb() + Reflect.WacStop, Reflect.WacStop }, Messages(seen));
 			Assert.False(soap.isEdited);
 		}
 
 		// The memo has its title; a phrase of the chief complaint's tab goes in at the memo's caret;
-		// adding with no medicine chosen is told, a medicine goes in and undo takes it back; the
-		// previous memo and OK, confirmed, read and save the comments of w.ac.
+		// a medicine goes in and undo takes it back; the previous memo and OK, confirmed, read and
+		// save the comments of w.ac.
 		[Fact]
 		public void MemoTakesAPhraseAndAMedicineAndSavesUpToTheSettings()
 		{
@@ -287,7 +286,6 @@ namespace EvviZo.Tests.Jobs
 				phrased = box.Text;
 				box.Text = "経過観察 ";
 				box.SelectionStart = box.TextLength;
-				Control<Button>(memo, "btn_medicine_add").PerformClick();
 				Control<TextBox>(memo, "tbx_medicine_name").Text = "ネオメドロール";
 				Control<TextBox>(memo, "tbx_medicine_amount1").Text = "1";
 				Control<RadioButton>(memo, "rbtn_unit_drop").Checked = true;
@@ -296,7 +294,6 @@ namespace EvviZo.Tests.Jobs
 				added = box.Text;
 				Control<Button>(memo, "btn_undo").PerformClick();
 				undone = box.Text;
-				Control<Button>(memo, "btn_medicine_add").PerformClick();
 				Control<Button>(memo, "btn_last_do").PerformClick();
 				Control<Button>(memo, "btn_ok").PerformClick();
 			});
@@ -306,17 +303,14 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("経過観察 元気あり", phrased);
 			Assert.Equal("経過観察 ネオメドロール 1滴 点眼", added);
 			Assert.Equal("経過観察 ", undone);
-			Assert.Contains("薬剤を選択してください。", Messages(seen));
-			Assert.Contains("前回のメモを読み込めませんでした。\r\n" + Reflect.WacStop, Messages(seen));
-			Assert.Contains(modMain.MESSAGE_EKARTE_20 + Reflect.WacStop, Messages(seen));
+			Assert.Equal(new[] { Reflect.WacStop, modMain.MESSAGE_EKARTE_24 + Reflect.WacStop, Reflect.WacStop, modMain.MESSAGE_EKARTE_18, modMain.MESSAGE_EKARTE_20 + Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, memo.DialogResult);
 		}
 
-		// The record of the day shown: a time that is none is told, 9:30 is written out, and the new
-		// record (what the add button saves behind its licence check) goes to the consult of w.ac;
-		// OK hands the karte OK, which reads the day again.
+		// The record of the day shown: 9:30 is written out, the add button asks the licence, which the
+		// stand-in refuses, and nothing is saved; OK hands the karte OK, which reads the day again.
 		[Fact]
-		public void MedicalRecordChecksTheTimeAndSavesUpToTheSettings()
+		public void MedicalRecordWritesTheTimeAndAddsBehindTheLicence()
 		{
 			DialogEkarteMedicalRecord record = new DialogEkarteMedicalRecord(7, "2026/08/01");
 			string day = null, time = null;
@@ -326,29 +320,26 @@ namespace EvviZo.Tests.Jobs
 			{
 				day = Control<Label>(record, "lbl_consult_date").Text;
 				TextBox clock = Control<TextBox>(record, "c1tbx_time");
-				clock.Text = "25:99";
-				Leave(clock);
 				clock.Text = "9:30";
 				Leave(clock);
 				time = clock.Text;
 				Control<TextBox>(record, "tbx_text").Text = "体重測定";
 				Control<TextBox>(record, "tbx_bw").Text = "4.2";
-				Reflect.Call(record, "save_medical_record", new object[] { null });
+				Control<Button>(record, "btn_add").PerformClick();
 				Control<Button>(record, "btn_ok").PerformClick();
 				answer = record.DialogResult;
 			}, out seen);
 
 			Assert.Equal("2026/08/01", day);
 			Assert.Equal("09:30", time);
-			Assert.Contains(Messages(seen), m => m.StartsWith("時刻を正しく入力してください。"));
-			Assert.EndsWith(Reflect.WacStop, Messages(seen).Last());
+			Assert.Equal((string)global::g.kk.bzin(), Messages(seen).Last());
 			Assert.False(record._is_ok);
 			Assert.Equal(DialogResult.OK, answer);
 		}
 
-		// Next with no schema chosen is told; the user's schema is chosen and drawn on (a rectangle in
-		// the pen's black, a line taken back, a text whose words the menu's text setting changes), and
-		// its add, confirmed, saves to the schema table of w.ac.
+		// The user's schema is chosen and drawn on (a rectangle in the red of the palette, a line taken
+		// back, a text whose words the menu's text setting changes), and its add, confirmed, saves to
+		// the schema table of w.ac.
 		[Fact]
 		public void SchemaIsDrawnOnAndSavedUpToTheSettings()
 		{
@@ -370,7 +361,6 @@ namespace EvviZo.Tests.Jobs
 			Queue<string> words = new Queue<string>(new[] { "腫瘤", "腫瘤 2cm" });
 			List<Form> seen = ShowAnsweringYes(schema, () =>
 			{
-				Control<Button>(schema, "btn_p1_next").PerformClick();
 				// The user's schemas as the schema table gives them (its connection is in w.ac).
 				Reflect.Set(schema, "__SchemaList_User", own);
 				Control<Button>(schema, "btn_p1_category_user").PerformClick();
@@ -378,6 +368,7 @@ namespace EvviZo.Tests.Jobs
 				Control<Button>(schema, "btn_p1_next").PerformClick();
 				onDrawPage = Control<TabControl>(schema, "TabControl1").SelectedTab == Reflect.Get(schema, "TabPage2");
 				Newtone.ImageKit.Win.ImageKit kit = (Newtone.ImageKit.Win.ImageKit)Reflect.Get(schema, "ImageKit1");
+				Reflect.Call(Control<PictureBox>(schema, "pbx_palette_red"), "OnClick", EventArgs.Empty);
 				foreach (string button in new[] { "btn_anno_rect", "btn_anno_line" })
 				{
 					Control<Button>(schema, button).PerformClick();
@@ -405,10 +396,9 @@ namespace EvviZo.Tests.Jobs
 				}
 			});
 
-			Assert.Contains("シェーマを選択してください。", Messages(seen));
 			Assert.True(onDrawPage);
 			Assert.Equal(1, drawn);
-			Assert.Equal(System.Drawing.Color.Black.ToArgb(), edge.ToArgb());
+			Assert.Equal(System.Drawing.Color.Red.ToArgb(), edge.ToArgb());
 			Assert.Equal("腫瘤 2cm", text);
 			Assert.EndsWith(Reflect.WacStop, Messages(seen).Last());
 		}

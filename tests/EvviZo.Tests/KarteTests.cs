@@ -60,10 +60,9 @@ namespace EvviZo.Tests.Jobs
 
 			// Its phrases and medicines are read from the settings class (w.ac) as it loads: the medicines
 			// tell that stop, and their efficacy list, sorted by a hidden column name, stops the load. The SOAP
-			// table and connection are in w.ac too: the entry says it could not save and is not saved.
-			Assert.Contains(seen, f => f.GetType().Name == "MessageBoxForm" && f.Text == "");
+			// table and connection are in w.ac too: the entry shows that stop and is not saved.
+			Assert.Equal(new[] { Reflect.WacStop, Reflect.WacStop }, seen.Where(f => f.GetType().Name == "MessageBoxForm").Select(Reflect.MessageOf));
 			Assert.IsType<IndexOutOfRangeException>(Assert.Single(stops));
-			Assert.Contains(seen, f => f.Text == "SOAP");
 			Assert.NotEqual(DialogResult.OK, soap.DialogResult);
 			Assert.False(soap.isEdited);
 		}

@@ -28,7 +28,6 @@ namespace EvviZo.Tests.Jobs
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
 				adding = dialog.btn_add.Visible && !dialog.btn_edit.Visible;
-				dialog.btn_add.PerformClick();
 				dialog.tbx_basic_info.Text = "室内飼い";
 				dialog.tbx_allergy.Text = "鶏肉";
 				dialog.btn_add.PerformClick();
@@ -36,7 +35,7 @@ namespace EvviZo.Tests.Jobs
 
 			Assert.Empty(stops);
 			Assert.True(adding);
-			Assert.Equal(new[] { "基本情報・既往歴・アレルギーのいずれかを入力してください。", "基本情報を保存できませんでした。" + Reflect.WacStop }, Messages(seen));
+			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
 
@@ -47,13 +46,12 @@ namespace EvviZo.Tests.Jobs
 			List<Form> seen;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
-				dialog.btn_add.PerformClick();
 				dialog.tbx_inquiry.Text = "昨日から食欲がない\r\n嘔吐2回";
 				dialog.btn_add.PerformClick();
 			}, out seen);
 
 			Assert.Empty(stops);
-			Assert.Equal(new[] { "問診を入力してください。", "問診を保存できませんでした。" + Reflect.WacStop }, Messages(seen));
+			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
 
@@ -207,19 +205,16 @@ namespace EvviZo.Tests.Jobs
 		public void LastDoHandsBackInsertOrOverwrite()
 		{
 			DialogEkarteLastDo dialog = new DialogEkarteLastDo(DialogEkarteLastDo.DispMode.Treat);
-			string asked = null;
 			bool overwriteFirst = false;
 			List<Form> seen;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
-				asked = dialog.lbl_msg.Text;
 				overwriteFirst = dialog.rbtn_new.Checked;
 				dialog.rbtn_insert.Checked = true;
 				dialog.btn_ok.PerformClick();
 			}, out seen);
 
 			Assert.Empty(stops);
-			Assert.Equal("前回の処置を入力します。今の入力をどうしますか？", asked);
 			Assert.True(overwriteFirst);
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
 			Assert.False(dialog.IsOverwrite);
