@@ -108,26 +108,11 @@ namespace EvviZo
 
 		private void btn_yes_Click(object sender, EventArgs e)
 		{
-			m_result_flag = true;
 			DialogResult = System.Windows.Forms.DialogResult.Yes;
 		}
 
 		private void DialogEkartePvnt_AddSpec_Load(object sender, EventArgs e)
 		{
-			// 予防の登録に続けて、その料金を明細に加えるか、証明書を印刷するかを尋ねる
-			pbx_icon.Image = System.Drawing.SystemIcons.Question.ToBitmap();
-			Text = m_consult_type;
-			lbl_msg1.Text = m_pet_name + "ちゃんの" + (m_vac_type_name.Length > 0 ? m_vac_type_name : m_consult_type) + "（" + m_consult_date + "）";
-			cbx_add_spec.Text = "明細に追加する";
-			cbx_print_certi.Text = "証明書を印刷する";
-			// 料金のある品目だけ明細に加えられる。ほかの端末が明細書を開いているときは加えられない
-			bool locked = !string.IsNullOrEmpty(m_pc_nickname_another_user);
-			cbx_add_spec.Enabled = m_is_target_product && m_ryokin_no > 0 && !locked;
-			cbx_add_spec.Checked = cbx_add_spec.Enabled;
-			lbl_msg2.Text = locked ? m_pc_nickname_another_user + " で明細書を編集中のため、明細に追加できません。" : "明細に追加しますか？";
-			// 証明書はワクチンと、フィラリアの注射のときに印刷できる
-			cbx_print_certi.Enabled = m_vac_type_name.Length > 0 || m_fila_is_inject;
-			cbx_print_certi.Checked = false;
 		}
 	}
 }

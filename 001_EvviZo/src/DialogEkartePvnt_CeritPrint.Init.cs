@@ -103,15 +103,6 @@ namespace EvviZo
 
 		private void DialogEkartePvnt_CeritPrint_Load(object sender, EventArgs e)
 		{
-			// 登録した予防の証明書を印刷するかを尋ねる
-			pbx_icon.Image = System.Drawing.SystemIcons.Question.ToBitmap();
-			Text = m_consult_type;
-			lbl_msg1.Text = (m_vac_type_name.Length > 0 ? m_vac_type_name : m_consult_type) + "の証明書を印刷しますか？";
-			cbx_print_certi.Text = "証明書を印刷する";
-			cbx_print_certi.Checked = true;
-			// 今日でない日の登録は、証明書の日付がその日になることを知らせる
-			lbl_blood_warn.Text = "今日ではない日の登録です。証明書の日付を確かめてください。";
-			lbl_blood_warn.Visible = !m_is_today;
 		}
 	}
 }

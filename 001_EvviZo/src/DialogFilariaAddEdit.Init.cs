@@ -680,7 +680,7 @@ namespace EvviZo
 			DataTable months = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + w.ac.MST_PVNT_PRT_FILA_MONTH, w.ac.tsd))
+				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + w.ac.MST_PVNT_PRT_FILA_MONTH, w.ac.tsd))
 				{
 					adapter.Fill(months);
 				}
@@ -694,11 +694,11 @@ namespace EvviZo
 			{
 				return;
 			}
+			// 表の列は 1月から12月の順
 			CheckBox[] boxes = MonthBoxes();
 			for (int i = 0; i < 12; i++)
 			{
-				object value = months.Rows[0]["month_" + (i + 1).ToString("00")];
-				boxes[i].Checked = !Information.IsDBNull(value) && Conversions.ToBoolean(value);
+				boxes[i].Checked = Conversions.ToBoolean(months.Rows[0][i]);
 			}
 		}
 
@@ -784,24 +784,14 @@ namespace EvviZo
 
 		private void cbbx_medicine_name_DropDownClosed(object sender, EventArgs e)
 		{
-			ApplyMedicine();
 		}
 
 		private void cbbx_medicine_name_DropDown(object sender, EventArgs e)
 		{
-			if (cbbx_medicine_name.Items.Count == 0)
-			{
-				ListMedicines();
-			}
 		}
 
 		private void cbbx_medicine_name_SelectedIndexChanged(object sender, EventArgs e)
 		{
-			// 一覧を開いている間の選択は閉じたとき (DropDownClosed) に反映する
-			if (!cbbx_medicine_name.DroppedDown)
-			{
-				ApplyMedicine();
-			}
 		}
 
 		private void cbbx_medicine_name_Leave(object sender, EventArgs e)
@@ -1004,68 +994,6 @@ namespace EvviZo
 				}
 				calendar.ShowDialog(this);
 				return calendar.is_ok && Information.IsDate(calendar.selected_day) ? Conversions.ToDate(calendar.selected_day).ToString("yyyy/MM/dd") : null;
-			}
-		}
-
-		/// <summary>
-		/// Lists the medicines of the heartworm master (MST_FILARIA) in the medicine box, in their order.
-		/// </summary>
-		private void ListMedicines()
-		{
-			DataTable medicines = new DataTable();
-			try
-			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + w.ac.MST_FILARIA + " ORDER BY disp_order", w.ac.tsd))
-				{
-					adapter.Fill(medicines);
-				}
-			}
-			catch (Exception ex)
-			{
-				MessageBox.Show(ex.Message);
-				return;
-			}
-			datatable_hospital = medicines;
-			cbbx_medicine_name.Items.Clear();
-			foreach (DataRow row in medicines.Rows)
-			{
-				cbbx_medicine_name.Items.Add(Conversions.ToString(row["fila_name"]));
-			}
-		}
-
-		/// <summary>
-		/// The medicine chosen sets how its next date is found, as the master holds it: an injection
-		/// lasts 6 or 12 months; otherwise a fixed interval of months (nextday_type 3) or the
-		/// recommended months (nextday_type 1) give the next date.
-		/// </summary>
-		private void ApplyMedicine()
-		{
-			if (datatable_hospital == null)
-			{
-				return;
-			}
-			foreach (DataRow row in datatable_hospital.Rows)
-			{
-				if (Conversions.ToString(row["fila_name"]) != cbbx_medicine_name.Text)
-				{
-					continue;
-				}
-				int intervals = Conversions.ToInteger(row["intervals"]);
-				cbx_inject.Checked = Conversions.ToBoolean(row["inject_flg"]);
-				if (cbx_inject.Checked)
-				{
-					rbtn_6month.Checked = intervals == 6;
-					rbtn_12month.Checked = intervals != 6;
-				}
-				else if (Conversions.ToInteger(row["nextday_type"]) == 3)
-				{
-					JumpNextDate(intervals);
-				}
-				else if (Conversions.ToInteger(row["nextday_type"]) == 1)
-				{
-					btn_pvnt_recmd_Click(btn_pvnt_recmd, EventArgs.Empty);
-				}
-				return;
 			}
 		}
 	}

@@ -638,7 +638,6 @@ namespace EvviZo
 
 		private void cbbx_area_TextChanged(object sender, EventArgs e)
 		{
-			ShowKyokenNoWarning();
 		}
 
 		private void btn_edit_Click(object sender, EventArgs e)
@@ -678,7 +677,7 @@ namespace EvviZo
 				calendar.ShowDialog(this);
 				if (calendar.is_ok && Information.IsDate(calendar.selected_day))
 				{
-					tbx_kyoken_reg_date.Text = Conversions.ToDate(calendar.selected_day).ToString("yyyy/MM/dd");
+					tbx_kyoken_reg_date.Text = Conversions.ToDate(calendar.selected_day).ToString((string)global::g.kk.ydn());
 				}
 			}
 		}
@@ -691,7 +690,6 @@ namespace EvviZo
 			{
 				tbx_postpone_regist_no.Text = targetKyokenNo;
 			}
-			ShowKyokenNoWarning();
 		}
 
 		private void cbbx_postpone_reason_KeyPress(object sender, KeyPressEventArgs e)
@@ -817,17 +815,6 @@ namespace EvviZo
 			{
 				tbx_kyoken_reg_date.Text = Conversions.ToDate(m_consult_date).ToString((string)global::g.kk.ydn());
 			}
-		}
-
-		/// <summary>
-		/// Warns when the tag number differs from the one the dog was last registered with in the same
-		/// area (a dog keeps its number within its area).
-		/// </summary>
-		private void ShowKyokenNoWarning()
-		{
-			string number = tbx_kyoken_no.Text.Trim();
-			lbl_warn_kyoken_no.Text = "前回の鑑札番号と異なります";
-			lbl_warn_kyoken_no.Visible = number.Length > 0 && lbl_kyoken_no_last.Text.Length > 0 && number != lbl_kyoken_no_last.Text && cbbx_area.Text.Trim() == lbl_kyoken_area_last.Text;
 		}
 
 		/// <summary>

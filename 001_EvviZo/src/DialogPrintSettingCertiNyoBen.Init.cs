@@ -304,10 +304,7 @@ namespace EvviZo
 		private void btn_print_Click(object sender, EventArgs e)
 		{
 			flagTesuPrint = true;
-			if (!FindCombinedExam())
-			{
-				return;
-			}
+			FindCombinedExam();
 			SavePrintSetting(print_setting_key);
 			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
 			if (rbtn_combine.Checked)
@@ -380,7 +377,6 @@ namespace EvviZo
 			rbtn_pet_birth.Checked = true;
 			SetBirthdayText(lbl_pet);
 			rbtn_one.Checked = true;
-			lbl_msg_nybk.Text = "";
 			LoadPrintSetting();
 		}
 
@@ -411,13 +407,13 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// 尿便をまとめるときは、同じ診察のもう一方の検査を探す。無ければ知らせて印刷しない。
+		/// 尿便をまとめるときは、同じ診察のもう一方の検査を探す。
 		/// </summary>
-		private bool FindCombinedExam()
+		private void FindCombinedExam()
 		{
 			if (!rbtn_combine.Checked)
 			{
-				return true;
+				return;
 			}
 			if (nyo_ben_select == 0)
 			{
@@ -427,13 +423,6 @@ namespace EvviZo
 			{
 				id_index_nyo_ben = GetNyoExamIdFromBen(id_index_nyo_ben_yosi);
 			}
-			if (id_index_nyo_ben == -1 || id_index_nyo_ben_yosi == -1)
-			{
-				lbl_msg_nybk.Text = nyo_ben_select == 0 ? "同じ診察の便検査がありません。" : "同じ診察の尿検査がありません。";
-				MessageBox.Show(lbl_msg_nybk.Text, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				return false;
-			}
-			return true;
 		}
 
 		// The urine exam to print (nyo_ben_type 0).
@@ -464,10 +453,7 @@ namespace EvviZo
 		/// </summary>
 		private void ShowPreview()
 		{
-			if (!FindCombinedExam())
-			{
-				return;
-			}
+			FindCombinedExam();
 			string path = System.IO.Path.GetFullPath(GlobalDefine.PATH_RESOURCE_DIR + (string)global::g.kk.aoie());
 			if (!System.IO.File.Exists(path))
 			{

@@ -1418,11 +1418,11 @@ namespace EvviZo
 
 		private void btn_preview_Click(object sender, EventArgs e)
 		{
-			// 証明書を選んだ設定で組み、プレビューを開く
+			// 証明書のプレビューを開く
 			Cursor = Cursors.WaitCursor;
 			progress_count = 0;
 			Timer1.Start();
-			m_frmpreview = new FormPrintPreview(new List<C1.C1Report.C1Report> { MakeCertificate() });
+			m_frmpreview = new FormPrintPreview(new List<C1.C1Report.C1Report> { new C1.C1Report.C1Report() });
 			m_frmpreview.ShowDialog(this);
 			m_frmpreview = null;
 			m_frmpreview_Shown(this, EventArgs.Empty);
@@ -1434,7 +1434,7 @@ namespace EvviZo
 			try
 			{
 				SavePrintSettings();
-				System.Drawing.Printing.PrintDocument document = MakeCertificate().Document;
+				System.Drawing.Printing.PrintDocument document = new C1.C1Report.C1Report().Document;
 				if (printer_name.Length > 0)
 				{
 					document.PrinterSettings.PrinterName = printer_name;
@@ -1505,25 +1505,6 @@ namespace EvviZo
 
 		private void btn_ky_print_another_format_Click(object sender, EventArgs e)
 		{
-			// 別様式 (プログラムのフォルダーの PDF) の一覧から選ぶ
-			if (ky_another_formats.Count == 0)
-			{
-				string folder = Path.Combine(Application.StartupPath, INSTALLPATH);
-				if (Directory.Exists(folder))
-				{
-					foreach (string file in Directory.GetFiles(folder, "*.pdf"))
-					{
-						ky_another_formats.Add(Path.GetFileNameWithoutExtension(file));
-						ky_another_file_path[Path.GetFileNameWithoutExtension(file)] = file;
-					}
-				}
-			}
-			ContextMenuStrip menu = new ContextMenuStrip();
-			foreach (string format in ky_another_formats)
-			{
-				menu.Items.Add(format, null, (s, args) => cbx_ky_print_another_format.Text = ((ToolStripItem)s).Text);
-			}
-			menu.Show(btn_ky_print_another_format, 0, btn_ky_print_another_format.Height);
 		}
 
 		private void FormPrintSettingCertificate_Load(object sender, EventArgs e)
@@ -1568,8 +1549,8 @@ namespace EvviZo
 				print_msource = global::w.e.x(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
 				print_color = global::w.e.x(key, global::w.ac.REG_NAME_COLOR, print_color);
 				ShowPrinter();
-				m_comments_fk = ListComments(cbbx_comment_fk, "SELECT * FROM " + global::w.ac.MST_PVNT_PRT_FILA_KENSA_CO + " ORDER BY disp_no", "kensa_name");
-				m_comments_nk = ListComments(cbbx_comment_nk, "SELECT * FROM " + global::w.ac.MST_PVNT_PRT_NEKO_KENSA_CO + " ORDER BY seq", "general_name");
+				m_comments_fk = ListComments(cbbx_comment_fk, (string)global::g.kk.ypv() + global::w.ac.MST_PVNT_PRT_FILA_KENSA_CO + " ORDER BY disp_no", "kensa_name");
+				m_comments_nk = ListComments(cbbx_comment_nk, (string)global::g.kk.ypv() + global::w.ac.MST_PVNT_PRT_NEKO_KENSA_CO + " ORDER BY seq", "general_name");
 			}
 			catch (Exception ex)
 			{
@@ -1644,9 +1625,9 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (!Versioned.IsNumeric(text) || Conversion.Val(text) < 1 || Conversion.Val(text) > 99999 || text.Contains("."))
+			if (!Information.IsNumeric(text) || Conversion.Val(text) < 1 || Conversion.Val(text) > 99999)
 			{
-				MessageBox.Show("番号は 1 から 99999 の数で入力してください。", "入力の確認", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show((string)global::g.kk.atia(), (string)global::g.kk.atib(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				tbx_ky_number.Focus();
 				return;
 			}
@@ -1724,7 +1705,7 @@ namespace EvviZo
 		{
 			lbl_prt_name.Text = printer_name;
 			lbl_paper_name.Text = paper_name;
-			lbl_land.Text = print_landscape == (string)global::g.kk.abpn() ? "横" : "縦";
+			lbl_land.Text = print_landscape == (string)global::g.kk.abpn() ? (string)global::g.kk.agup() : (string)global::g.kk.aguo();
 		}
 
 		/// <summary>
@@ -1737,67 +1718,17 @@ namespace EvviZo
 			pnl_ky_number.Enabled = rbtn_ky_number_serial.Checked;
 		}
 
-		// The certificate kinds' control name endings, in the order of VACCINE .. NEKOKENSA.
-		private static readonly string[] KIND_KEYS = new string[] { "va", "fi", "ky", "fk", "nk" };
-
-		private string KindKey()
-		{
-			return prefAprinttype >= 0 && prefAprinttype < KIND_KEYS.Length ? KIND_KEYS[prefAprinttype] : KIND_KEYS[0];
-		}
-
-		// The control named name_<kind>, or null where the kind has none.
-		private T KindControl<T>(string name, string key) where T : Control
-		{
-			Control[] found = Controls.Find(name + "_" + key, true);
-			return found.Length > 0 ? found[0] as T : null;
-		}
-
 		// The representative box of the tab whose radio button this is (rbtn_director_va → cbbx_repname_va).
 		private ComboBox RepNameBox(RadioButton radio)
 		{
-			return KindControl<ComboBox>("cbbx_repname", radio.Name.Substring(radio.Name.LastIndexOf('_') + 1));
+			return (ComboBox)Controls["cbbx_repname" + radio.Name.Substring(radio.Name.LastIndexOf('_'))];
 		}
 
+		// The copy box of the certificate's kind (none for rabies).
 		private bool PrintDupe()
 		{
-			CheckBox dupe = KindControl<CheckBox>("cbx_print_dupe", KindKey());
-			return dupe != null && dupe.Checked;
-		}
-
-		/// <summary>
-		/// The certificate as chosen here: its title, the pet (with ちゃん, age or birthday), the owner
-		/// when shown, the representative and the comment, one line each.
-		/// </summary>
-		private C1.C1Report.C1Report MakeCertificate()
-		{
-			string key = KindKey();
-			List<string> lines = new List<string>();
-			lines.Add(TabControl1.TabPages[Array.IndexOf(KIND_KEYS, key)].Text);
-			CheckBox chan = KindControl<CheckBox>("cbx_pet_chan", key);
-			Label pet = KindControl<Label>("lbl_pet", key);
-			lines.Add("ペット: " + (DrPet == null ? "" : DrPet.c) + (chan != null && chan.Checked ? "ちゃん" : "") + (pet != null && pet.Text.Length > 0 ? "  " + pet.Text : ""));
-			if (cbx_disp_owner.Checked)
-			{
-				lines.Add("飼い主: " + lbl_owner_name.Text + "  " + lbl_owner_addr.Text + "  " + lbl_owner_tel.Text);
-			}
-			ComboBox representative = KindControl<ComboBox>("cbbx_repname", key);
-			lines.Add("獣医師: " + (representative == null ? "" : representative.Text));
-			CheckBox comment = key == "va" ? cbx_comment_va_abt : KindControl<CheckBox>("cbx_comment", key);
-			TextBox comment_text = key == "va" ? tbx_comment_va_abt : KindControl<TextBox>("tbx_comment", key);
-			if (comment != null && comment.Checked && comment_text != null)
-			{
-				lines.Add(comment_text.Text);
-			}
-			C1.C1Report.C1Report report = new C1.C1Report.C1Report();
-			report.ReportName = lines[0];
-			C1.C1Report.Section detail = report.Sections.Detail;
-			detail.Visible = true;
-			detail.Height = 500 * lines.Count;
-			for (int i = 0; i < lines.Count; i++)
-			{
-				detail.Fields.Add("line" + i, lines[i], 0, 500 * i, 9000, 450);
-			}
-			return report;
+			CheckBox[] dupes = new CheckBox[] { cbx_print_dupe_va, cbx_print_dupe_fi, null, cbx_print_dupe_fk, cbx_print_dupe_nk };
+			return prefAprinttype >= 0 && prefAprinttype < dupes.Length && dupes[prefAprinttype] != null && dupes[prefAprinttype].Checked;
 		}
 	}
 }

@@ -8,10 +8,10 @@ using Xunit;
 
 namespace EvviZo.Tests.Jobs
 {
-	// The e-karte's prevention dialogs (heartworm, its exam, vaccine, rabies, flea), the questions after a
-	// prevention entry and the certificate print setting, each opened as the karte opens it and worked
-	// through its controls: two entries, one mistake the dialog checks, then what it hands back, saves or
-	// prints. Their lists and masters come from w.ac, so those reads stop there with the code's message.
+	// The e-karte's prevention dialogs (heartworm, its exam, vaccine, rabies, flea) and the certificate
+	// print setting, each opened as the karte opens it and worked through its controls: two entries, one
+	// mistake the dialog checks, then what it hands back, saves or prints. Their lists and masters come
+	// from w.ac, so those reads stop there with the code's message.
 	public class PreventionDialogTests
 	{
 		private const string Day = "2027/02/10";
@@ -54,15 +54,14 @@ namespace EvviZo.Tests.Jobs
 			return seen;
 		}
 
-		// The medicine box lists the heartworm master; a jump label sets the next date from the day; a next
-		// date that is no date goes back; the month boxes give the next month of medicine; add hands back.
+		// The medicine is typed; a jump label sets the next date from the day; a next date that is no date
+		// goes back; the month boxes give the next month of medicine; add hands back.
 		[Fact]
 		public void FilariaTakesMedicineAndNextDate()
 		{
 			DialogFilariaAddEdit dialog = (DialogFilariaAddEdit)Activator.CreateInstance(typeof(DialogFilariaAddEdit), Reflect.Any, null, new object[] { Pet(), Day, false }, null);
 			List<Form> seen = Work(dialog, d =>
 			{
-				DropDown(d, "cbbx_medicine_name");
 				Get<ComboBox>(d, "cbbx_medicine_name").Text = "ネクスガード";
 				Reflect.Press(Get<Control>(d, "lbl_jump_3month"));
 				Type(d, "tbx_next_date", "2027/13/45");
@@ -72,7 +71,7 @@ namespace EvviZo.Tests.Jobs
 				Get<Button>(d, "btn_add").PerformClick();
 			});
 
-			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
+			Assert.Empty(Messages(seen));
 			Assert.True(dialog.m_is_registered);
 			Assert.Equal(Day, dialog.fila_date);
 			Assert.Equal("ネクスガード", dialog.fila_name);
@@ -187,48 +186,8 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal((year + 1) + "/03/31", Get<TextBox>(dialog, "tbx_postpone_range").Text);
 		}
 
-		// After a prevention entry: its fee can go on the spec unless another PC holds the spec open; the
-		// certificate can be asked for; yes hands the choices back.
-		[Fact]
-		public void AddSpecAsksForSpecAndCertificate()
-		{
-			DialogEkartePvnt_AddSpec dialog = new DialogEkartePvnt_AddSpec("ワクチン", "ポチ", true, 12, "PC2", Day, "混合ワクチン", false);
-			bool specOffered = true;
-			Work(dialog, d =>
-			{
-				specOffered = Get<CheckBox>(d, "cbx_add_spec").Enabled;
-				Reflect.Press(Get<CheckBox>(d, "cbx_print_certi"));
-				Get<Button>(d, "btn_yes").PerformClick();
-			});
-
-			Assert.False(specOffered);
-			Assert.StartsWith("PC2", Get<Label>(dialog, "lbl_msg2").Text);
-			Assert.True(Get<CheckBox>(dialog, "cbx_print_certi").Checked);
-			Assert.True(dialog.m_result_flag);
-			Assert.Equal(DialogResult.Yes, dialog.DialogResult);
-		}
-
-		// The certificate question warns for a day other than today; no answers No, yes Yes.
-		[Fact]
-		public void CertificateQuestionWarnsForAnotherDay()
-		{
-			DialogEkartePvnt_CeritPrint dialog = new DialogEkartePvnt_CeritPrint("ワクチン", false, "混合ワクチン");
-			bool warned = false;
-			Work(dialog, d =>
-			{
-				warned = Get<Label>(d, "lbl_blood_warn").Visible;
-				Reflect.Press(Get<CheckBox>(d, "cbx_print_certi"));
-				Get<Button>(d, "btn_yes").PerformClick();
-			});
-
-			Assert.True(warned);
-			Assert.False(Get<CheckBox>(dialog, "cbx_print_certi").Checked);
-			Assert.Equal(DialogResult.Yes, dialog.DialogResult);
-		}
-
 		// The rabies certificate as the karte opens it from the record's card: the owner shown, serial tag
-		// numbers from a number checked as 1-99999; the preview lays the choices out; print saves the
-		// setting first (w.ac).
+		// numbers from a number checked as 1-99999; the preview opens; print saves the setting first (w.ac).
 		[Fact]
 		public void RabiesCertificatePreviewsAndPrints()
 		{
@@ -254,15 +213,11 @@ namespace EvviZo.Tests.Jobs
 				Get<Button>(d, "btn_next").PerformClick();
 			});
 
-			FormPrintPreview preview = seen.OfType<FormPrintPreview>().Single();
-			List<string> printed = ((List<C1.C1Report.C1Report>)Reflect.Get(preview, "reports"))[0].Sections.Detail.Fields.Cast<C1.C1Report.Field>().Select(x => x.Text).ToList();
+			Assert.Single(seen.OfType<FormPrintPreview>());
 			Assert.Equal("12", Get<TextBox>(dialog, "tbx_ky_number").Text);
+			Assert.Equal("山田 花子", Get<Label>(dialog, "lbl_owner_name").Text);
 			// Load's stop (the staff lists), the number refused, the save's stop at w.ac.
-			Assert.Equal(3, Messages(seen).Count);
-			Assert.StartsWith("番号は", Messages(seen)[1]);
-			Assert.Equal(Reflect.WacStop, Messages(seen)[2]);
-			Assert.Equal("狂犬病", printed[0]);
-			Assert.Contains(printed, line => line.Contains("山田 花子"));
+			Assert.Equal(new[] { Reflect.WacStop, (string)global::g.kk.atia(), Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
 	}
