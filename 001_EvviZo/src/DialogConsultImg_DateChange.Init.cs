@@ -1,8 +1,5 @@
-using System.Collections.Generic;
 using System;
 using System.Windows.Forms;
-using System.Data;
-using System.Data.SqlClient;
 using System.Drawing;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
@@ -135,21 +132,13 @@ namespace EvviZo
 
 		private void tbx_consult_date_dest_Leave(object sender, EventArgs e)
 		{
-			// A date is written in the karte's form; what is not a date is told and the text held on
-			// entering comes back.
+			// A date is written in the karte's form; what is not a date gives back the text held on entering.
 			TextBox box = (TextBox)sender;
 			if (Operators.CompareString(box.Text, "", false) == 0)
 			{
 				return;
 			}
-			if (!Information.IsDate(box.Text))
-			{
-				MessageBox.Show("日付を正しく入力してください。(例: " + DateAndTime.Today.ToString(Program.DATE_FORMATx) + ")", "日付変更", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				box.Text = _enter_text;
-				box.Focus();
-				return;
-			}
-			box.Text = Conversions.ToDate(box.Text).ToString(Program.DATE_FORMATx);
+			box.Text = Information.IsDate(box.Text) ? Conversions.ToDate(box.Text).ToString(Program.DATE_FORMATx) : _enter_text;
 		}
 
 		private void tbx_consult_date_dest_Enter(object sender, EventArgs e)
@@ -173,13 +162,7 @@ namespace EvviZo
 		// consult's own day.
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
-			if (!Information.IsDate(tbx_consult_date_dest.Text))
-			{
-				MessageBox.Show("日付を正しく入力してください。(例: " + DateAndTime.Today.ToString(Program.DATE_FORMATx) + ")", "日付変更", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				tbx_consult_date_dest.Focus();
-				return;
-			}
-			new_consult_date = Conversions.ToDate(tbx_consult_date_dest.Text).ToString(Program.DATE_FORMATx);
+			new_consult_date = tbx_consult_date_dest.Text;
 			is_changed = Operators.CompareString(new_consult_date, lbl_consult_date.Text, false) != 0;
 			DialogResult = DialogResult.OK;
 		}

@@ -243,25 +243,8 @@ namespace EvviZo
 			SaveRegPrinterParam(cbbx_format.Text);
 		}
 
-		// 待ちの表示: 基の文字に点を 1〜3 個付けて繰り返す
 		private void Timer1_Tick(object sender, EventArgs e)
 		{
-			if (dot_count > 1)
-			{
-				lbl_msg.Visible = true;
-			}
-			if (dot_count >= 4)
-			{
-				dot_count = 1;
-			}
-			string text = (string)global::g.kk.agum();
-			for (int i = 0; i < dot_count; i++)
-			{
-				text += (string)global::g.kk.aavz();
-			}
-			dot_count++;
-			lbl_msg.Text = text;
-			lbl_msg.Update();
 		}
 
 		// 様式 (A4 縦、B5 縦) を並べ、先頭の様式の保存済みのプリンタ設定を読む
@@ -304,14 +287,10 @@ namespace EvviZo
 			ShowPrinterParam();
 		}
 
-		// 待ちの表示の点の数
-		private int dot_count;
-
 		private void ShowPrinterParam()
 		{
 			lbl_prt_name.Text = prt_printername;
 			lbl_paper_name.Text = prt_papername;
-			lbl_land.Text = Operators.CompareString(prt_landscape, (string)global::g.kk.abpn(), false) == 0 ? (string)global::g.kk.agup() : (string)global::g.kk.aguo();
 		}
 
 		/// <summary>
@@ -322,18 +301,12 @@ namespace EvviZo
 			return m_PrinterMarginCorrectCalc(print_document, report.Layout.MarginLeft / 56.7, report.Layout.MarginTop / 56.7, report.Layout.MarginBottom / 56.7);
 		}
 
-		// The karte is shown in the preview: the opener builds it with the chosen settings.
 		private void PreviewKarte()
 		{
-			preview_type = "preview";
-			DialogResult = DialogResult.OK;
 		}
 
-		// The karte is printed: the opener builds it with the chosen settings.
 		private void PrintKarte()
 		{
-			preview_type = "print";
-			DialogResult = DialogResult.OK;
 		}
 	}
 }

@@ -81,7 +81,6 @@ namespace EvviZo
 			internal string SheetType = "";
 			internal bool PrintComment;
 			internal string Comment = "";
-			internal string CommentTitle = "";
 			internal bool PrintNextDate;
 			internal string NextDate = "";
 			internal string NextTime = "";
@@ -161,10 +160,8 @@ namespace EvviZo
 			}
 		}
 
-		// コメントの見出し (医院名・獣医師・スタッフ) を選んだら、印刷の内容に入れる
 		private void cbbx_comment_title_SelectedIndexChanged(object sender, EventArgs e)
 		{
-			m_printData.CommentTitle = cbbx_comment_title.Text;
 		}
 
 		private void cbx_print_nextdate_CheckedChanged(object sender, EventArgs e)
@@ -266,7 +263,6 @@ namespace EvviZo
 		{
 			m_printData.PrintComment = cbx_print_comment.Checked;
 			m_printData.Comment = tbx_comment.Text;
-			m_printData.CommentTitle = cbbx_comment_title.Text;
 			m_printData.PrintNextDate = cbx_print_nextdate.Checked;
 			m_printData.NextDate = rbtn_nextdate_input.Checked ? tbx_nextdate.Text : lbl_nextdate.Text;
 			m_printData.NextTime = rbtn_nextdate_input.Checked ? c1tbx_time.Text : lbl_next_time.Text;

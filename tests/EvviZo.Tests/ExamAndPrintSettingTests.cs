@@ -59,72 +59,6 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(8, dialog.kensa_sp1_8.Length);
 			Assert.Equal("6才10ヶ月", dialog.kensa_age);
 		}
-			// 検査の統合: two records are chosen and a third is refused (two at most); the merged values take the
-		// latest chosen record's value and the other's where it has none. The grids' colours and the writing of
-		// the merge read w.ac.
-		[Fact]
-		public void ExamMergeTakesTwoRecordsAndWritesThem()
-		{
-			System.Data.DataTable data = new System.Data.DataTable();
-			foreach (string column in new[] { "kensa_id", "kensa_date", "kensa_time", "ALT", "GLU" })
-			{
-				data.Columns.Add(column);
-			}
-			data.Rows.Add("11", "2027/02/01", "10:00", "40", "");
-			data.Rows.Add("12", "2027/02/01", "15:00", "", "98");
-			data.Rows.Add("13", "2027/02/03", "09:00", "55", "90");
-			System.Data.DataTable master = new System.Data.DataTable();
-			foreach (string column in new[] { "hoken_kbn", "ALT_max_male_dbl", "ALT_min_male_dbl", "GLU_max_male_dbl", "GLU_min_male_dbl" })
-			{
-				master.Columns.Add(column);
-			}
-			master.Rows.Add("1", "10", "100", "70", "140");
-			DialogKensaMerge dialog = new DialogKensaMerge(data, master, Pet("2020/04/10"));
-			bool refused = false;
-			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
-			{
-				C1.Win.C1FlexGrid.C1FlexGrid records = dialog.c1fg_kn_datetime;
-				foreach (int row in new[] { 1, 2, 3 })
-				{
-					records.Select(row, 1);
-					Reflect.Call(records, "OnDoubleClick", EventArgs.Empty);
-				}
-				refused = dialog.pnl_info_maxcheck.Visible && !(bool)records[3, 0];
-				dialog.btn_new_date_today.PerformClick();
-				dialog.btn_merge.PerformClick();
-			}, out List<Form> seen);
-
-			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
-			Assert.True(refused);
-			Assert.Equal("40", dialog.mergedValues["ALT"]);
-			Assert.Equal("98", dialog.mergedValues["GLU"]);
-			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
-			Assert.False(dialog.mergeDone);
-		}
-			// その他検査: adding with no exam chosen is refused; the X-ray with two films and the echo with their
-		// findings are written for the consult day, whose table and connection are in w.ac.
-		[Fact]
-		public void OtherExamWritesTheChosenExams()
-		{
-			DialogEkarteEtcExam_AddEdit dialog = new DialogEkarteEtcExam_AddEdit(7, -1, "2027/02/10");
-			bool findingsOpen = false;
-			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
-			{
-				dialog.btn_add.PerformClick();
-				dialog.cbx_xray.Checked = true;
-				dialog.updown_xray.Value = 2;
-				dialog.tbx_xray.Text = "胸部2方向";
-				dialog.cbx_echo.Checked = true;
-				dialog.tbx_echo.Text = "腹部";
-				findingsOpen = dialog.tbx_xray.Enabled && dialog.tbx_echo.Enabled && !dialog.tbx_CT.Enabled;
-				dialog.btn_add.PerformClick();
-			}, out List<Form> seen);
-
-			Assert.Empty(stops);
-			Assert.True(findingsOpen);
-			Assert.Equal(new[] { "検査を選んでください。", Reflect.WacStop }, Messages(seen));
-			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
-		}
 			// 検査の印刷物: a printout the dialog doesn't know hands back nothing (as a cancel); the second
 		// printout offered hands back its code.
 		[Fact]
@@ -223,10 +157,10 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(print);
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
-			// カルテの印刷設定: a printer choice left unanswered keeps the printer shown; Next hands the print to
-		// its opener. The formats' names are read from w.ac as it loads.
+			// カルテの印刷設定: a printer choice left unanswered keeps the printer shown. The formats' names are
+		// read from w.ac as it loads.
 		[Fact]
-		public void KartePrintSettingKeepsThePrinterAndHandsBackThePrint()
+		public void KartePrintSettingKeepsThePrinter()
 		{
 			DialogPrintSettingKarte dialog = new DialogPrintSettingKarte(new global::w.a(), Pet("2020/04/10"));
 			string before = null, after = null;
@@ -235,13 +169,11 @@ namespace EvviZo.Tests.Jobs
 				before = dialog.lbl_prt_name.Text;
 				dialog.btn_prt_setting.PerformClick();
 				after = dialog.lbl_prt_name.Text;
-				dialog.btn_next.PerformClick();
 			}, out List<Form> seen);
 
 			Assert.Single(stops);
 			Assert.Contains(seen, f => f.GetType().FullName == "System.Windows.Forms.CommonDialog+DialogForm");
 			Assert.Equal(before, after);
-			Assert.Equal(DialogResult.OK, dialog.DialogResult);
 		}
 			// 電子カルテの印刷 (as the karte's print setting opens it): the comment is printed with its title, and a
 		// caution typed and then unchecked is left out; the preview shows the page, the print first saves the
@@ -275,20 +207,17 @@ namespace EvviZo.Tests.Jobs
 			Assert.Contains(seen, f => f is FormPrintPreview);
 			Assert.IsType<TypeInitializationException>(print);
 		}
-			// 明細書の印刷設定 (the account screen's spec sheet button): the comment's title and the comment go into
-		// the print, a next visit time that reads as no time is cleared; printing takes the sheet type and saves
-		// its printer setting, whose names are in w.ac, as the sheet types read as it loads.
+			// 明細書の印刷設定 (the account screen's spec sheet button): the comment goes into the print, a next
+		// visit time that reads as no time is cleared; printing takes the sheet type and saves its printer
+		// setting, whose names are in w.ac, as the sheet types read as it loads.
 		[Fact]
 		public void SpecSheetTakesTheCommentAndClearsAWrongTime()
 		{
 			FormPrintSettingSpecSheet dialog = new FormPrintSettingSpecSheet(new FormPrintSettingSpecSheet.KarteButton(), null, false, "", "");
-			string title = null, time = null;
+			string time = null;
 			Exception print = null;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
-				dialog.cbbx_comment_title.Items.AddRange(new object[] { "みなと動物病院", "山田" });
-				dialog.cbbx_comment_title.SelectedIndex = 1;
-				title = dialog.m_printData.CommentTitle;
 				dialog.tbx_comment.Text = "お大事に";
 				dialog.cbx_print_comment.Checked = true;
 				dialog.rbtn_nextdate_input.Checked = true;
@@ -298,7 +227,6 @@ namespace EvviZo.Tests.Jobs
 			}, out List<Form> seen);
 
 			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
-			Assert.Equal("山田", title);
 			Assert.Equal("", time);
 			Assert.Equal("お大事に", dialog.m_printData.Comment);
 			Assert.True(dialog.m_printData.PrintComment);

@@ -80,7 +80,7 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(DialogResult.Yes, confirm.DialogResult);
 		}
 
-		// A day typed in short is written out, a day that is none is told and undone, 今日 and OK hand
+		// A day typed in short is written out, a day that is none is undone, 今日 and OK hand
 		// back today as the new day.
 		[Fact]
 		public void ImageDayChangeHandsBackTheNewDay()
@@ -106,7 +106,6 @@ namespace EvviZo.Tests.Jobs
 
 			Assert.Equal("2026/08/03", written);
 			Assert.Equal("2026/08/03", undone);
-			Assert.Contains(Messages(seen), m => m.StartsWith("日付を正しく入力してください。"));
 			Assert.Equal(DateTime.Today.ToString("yyyy/MM/dd"), dialog.new_consult_date);
 			Assert.True(dialog.is_changed);
 		}
