@@ -1,10 +1,7 @@
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
-using System.Collections.Generic;
 using System.Data;
-using System.Data.SqlClient;
-using System.Drawing;
 using System.Windows.Forms;
 
 namespace EvviZo
@@ -14,13 +11,6 @@ namespace EvviZo
 	// diagnoses sit in the pet insurance boxes (_pf, with their onset dates) and the Anicom/iPet boxes.
 	public partial class DialogEkarteAccont
 	{
-		// 写した明細: 明細書を閉じても残り、次に開いた明細書に貼り付けられる
-		private static List<object[]> copied_spec_details = new List<object[]>();
-		private static string copied_karte_no = "";
-		private static string copied_cust_name = "";
-		private static string copied_pet_name = "";
-		private static string[] copied_diagnoses = new string[] { "", "" };
-
 		// 明細書ごとの値引: 入る前の値 (正しくない入力はこれに戻す)
 		private string discount_by_spec_before = "";
 
@@ -43,20 +33,14 @@ namespace EvviZo
 		// 料金の一覧を料金名で絞る: 既定の一覧 (Load と同じ選び方) のうち名前に入力を含むもの、空なら既定の一覧
 		private void tbx_search_TextChanged(object sender, EventArgs e)
 		{
-			DataRow[] rows = this.ohTableVFD.Select((string)global::g.kk.zkm());
-			string word = this.tbx_search.Text.Trim();
-			if (word != "")
-			{
-				rows = Array.FindAll(rows, row => Conversions.ToString(row["ryokin_name"]).Contains(word));
-			}
-			this.ohRowsDisplatTax = rows;
-			this.output_element_by_selectget(rows);
+			this.ohRowsDisplatTax = UserCtrlEkarteAccount.FindFees(this.ohTableVFD.Select((string)global::g.kk.zkm()), this.tbx_search.Text.Trim());
+			this.output_element_by_selectget(this.ohRowsDisplatTax);
 		}
 
 		// 前回の病名 (ペット保険の一つ目・二つ目): このペットの前の明細書の病名と発症日
 		private void btn_do_last_diag1_pf_Click(object sender, EventArgs e)
 		{
-			DataTable last = this.get_last_spec();
+			DataTable last = UserCtrlEkarteAccount.GetLastSpec(this.ohKarteItem.w, this.o_flag_transfer);
 			if (last.Rows.Count > 0)
 			{
 				this.tbx_diagnosis1_pf.Text = Conversions.ToString(last.Rows[0]["diagnosis1"]);
@@ -66,7 +50,7 @@ namespace EvviZo
 
 		private void btn_do_last_diag2_pf_Click(object sender, EventArgs e)
 		{
-			DataTable last = this.get_last_spec();
+			DataTable last = UserCtrlEkarteAccount.GetLastSpec(this.ohKarteItem.w, this.o_flag_transfer);
 			if (last.Rows.Count > 0)
 			{
 				this.tbx_diagnosis2_pf.Text = Conversions.ToString(last.Rows[0]["diagnosis2"]);
@@ -77,7 +61,7 @@ namespace EvviZo
 		// 前回の病名 (アニコム・iPet): 前の明細書の二つの病名
 		private void btn_do_last_diag_anicom_ipet_Click(object sender, EventArgs e)
 		{
-			DataTable last = this.get_last_spec();
+			DataTable last = UserCtrlEkarteAccount.GetLastSpec(this.ohKarteItem.w, this.o_flag_transfer);
 			if (last.Rows.Count > 0)
 			{
 				this.tbx_diagnosis1_anicom_ipet.Text = Conversions.ToString(last.Rows[0]["diagnosis1"]);
@@ -137,30 +121,10 @@ namespace EvviZo
 			new DialogDiagnosisList(true, ref tbx1, ref tbx2).ShowDialog(this);
 		}
 
-		// 明細の写し: 明細の行と、この明細書のカルテ番号・飼い主・ペット・病名 (貼り付けの確認に出す)
+		// 明細の写し
 		private void btn_copy_spec_detail_Click(object sender, EventArgs e)
 		{
-			C1.Win.C1FlexGrid.C1FlexGrid grid = this.c1fg_spec_detail;
-			copied_spec_details.Clear();
-			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)
-			{
-				object[] cells = new object[grid.Cols.Count];
-				for (int col = 0; col < cells.Length; col++)
-				{
-					cells[col] = grid[row, col];
-				}
-				copied_spec_details.Add(cells);
-			}
-			if (copied_spec_details.Count == 0)
-			{
-				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(this);
-				return;
-			}
-			copied_karte_no = this.lbl_karte_no.Text;
-			copied_cust_name = this.ohOwnerItem == null ? "" : this.ohOwnerItem.x + (string)global::g.kk.xtr() + this.ohOwnerItem.mh;
-			copied_pet_name = this.lbl_pet_name.Text;
-			copied_diagnoses = this.get_diagnoses();
-			new DialogSpecDetailCopyPaste(0, copied_spec_details.Count).ShowDialog(this);
+			UserCtrlEkarteAccount.CopyDetails(this, this.c1fg_spec_detail, this.lbl_karte_no.Text, this.ohOwnerItem, this.lbl_pet_name.Text, this.diagnosis_boxes());
 		}
 
 		// 料金の区分の項目を選んだ: その項目の料金を一覧に出す (-1 は選ばずに閉じた)
@@ -169,55 +133,16 @@ namespace EvviZo
 			this.input_element_by_selectget(this.dbtn_dropdown_Index, Conversions.ToInteger(this.frm_item.ret));
 		}
 
-		// 写した明細の貼り付け: 写した先を確かめて明細の終わりに足す; 病名も貼るなら病名の欄にも
+		// 写した明細の貼り付け
 		private void btn_paste_spec_Click(object sender, EventArgs e)
 		{
-			if (copied_spec_details.Count == 0)
-			{
-				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(this);
-				return;
-			}
-			DialogSpecDetailCopyPaste dialog = new DialogSpecDetailCopyPaste(1, copied_spec_details.Count, copied_karte_no, copied_cust_name, copied_pet_name, copied_diagnoses, copied_karte_no == this.lbl_karte_no.Text);
-			if (dialog.ShowDialog(this) != DialogResult.Yes)
-			{
-				return;
-			}
-			foreach (object[] cells in copied_spec_details)
-			{
-				this.c1fg_spec_detail.AddItem(cells, this.c1fg_spec_detail.Rows.Count, 0);
-			}
-			if (dialog.cbx_paste_diagnosis.Checked)
-			{
-				this.set_diagnoses(copied_diagnoses);
-			}
+			UserCtrlEkarteAccount.PasteDetails(this, this.c1fg_spec_detail, this.lbl_karte_no.Text, this.diagnosis_boxes());
 		}
 
-		// 前回の明細: このペットの前の明細書の明細を確かめて足す (前が無ければ確認がそう言う)
+		// 前回の明細
 		private void btn_do_lastspec_Click(object sender, EventArgs e)
 		{
-			DataTable last = this.get_last_spec();
-			int last_spec_id = -1;
-			string consult_date = "";
-			string[] diagnoses = new string[] { "", "" };
-			DataTable details = new DataTable();
-			if (last.Rows.Count > 0)
-			{
-				DataRow spec = last.Rows[0];
-				last_spec_id = Conversions.ToInteger(spec["spec_id"]);
-				consult_date = Conversions.ToString(spec["consult_date"]);
-				diagnoses = new string[] { Conversions.ToString(spec["diagnosis1"]), Conversions.ToString(spec["diagnosis2"]) };
-				details = UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, last_spec_id);
-			}
-			DialogSpecDetailLastDo dialog = new DialogSpecDetailLastDo(last_spec_id, consult_date, this.lbl_karte_no.Text, this.lbl_pet_name.Text, details.Rows.Count, diagnoses);
-			if (dialog.ShowDialog(this) != DialogResult.Yes)
-			{
-				return;
-			}
-			this.add_spec_detail_rows(details.Select());
-			if (dialog.cbx_paste_diagnosis.Checked)
-			{
-				this.set_diagnoses(diagnoses);
-			}
+			UserCtrlEkarteAccount.AddLastSpec(this, this.c1fg_spec_detail, this.ohKarteItem.w, this.o_flag_transfer, this.lbl_karte_no.Text, this.lbl_pet_name.Text, this.diagnosis_boxes());
 		}
 
 		// 料金の一覧とセットの一覧を切り替える
@@ -308,15 +233,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			DataTable details = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
-			{
-				SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.MST_SPECSET_DETAIL + " where SET_ID = @set_id", cn);
-				cmd.Parameters.AddWithValue("@set_id", flxset[flxset.Row, "SET_ID"]);
-				cn.Open();
-				details.Load(cmd.ExecuteReader());
-			}
-			this.add_spec_detail_rows(details.Select());
+			UserCtrlEkarteAccount.AddSpecDetailRows(this.c1fg_spec_detail, UserCtrlEkarteAccount.ReadSetDetails(flxset[flxset.Row, "SET_ID"]).Select());
 		}
 
 		// 明細書ごとの値引: Enter で動かない (UserCtrlEkarteAccount の同じ欄と同じ)
@@ -472,24 +389,7 @@ namespace EvviZo
 			{
 				day = DateTime.Today;
 			}
-			FormCalendar calendar = new FormCalendar(location, ref dateBox, day);
-			calendar.FormClosed += (s, args) => ((FormCalendar)s).Dispose();
-			calendar.Show(this);
-		}
-
-		// このペットの前の明細書 (消していないもので一番新しいもの); 無ければ行の無い表
-		private DataTable get_last_spec()
-		{
-			DataTable last = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
-			{
-				SqlCommand cmd = new SqlCommand("select top 1 * from " + global::w.ac.TBL_SPEC + " where pet_id = @pet_id and spec_id <> @spec_id and delete_flg = 0 order by spec_id desc", cn);
-				cmd.Parameters.AddWithValue("@pet_id", this.ohKarteItem.w);
-				cmd.Parameters.AddWithValue("@spec_id", this.o_flag_transfer);
-				cn.Open();
-				last.Load(cmd.ExecuteReader());
-			}
-			return last;
+			new FormCalendar(location, ref dateBox, day).Show(this);
 		}
 
 		// 料金の一覧で選んだ行の料金 (一覧は ohRowsDisplatTax を順に出している)
@@ -500,44 +400,13 @@ namespace EvviZo
 			{
 				return;
 			}
-			this.add_spec_detail_rows(new DataRow[] { this.ohRowsDisplatTax[index] });
+			UserCtrlEkarteAccount.AddSpecDetailRows(this.c1fg_spec_detail, new DataRow[] { this.ohRowsDisplatTax[index] });
 		}
 
-		// 明細の終わりに一組 (明細の行とその注記の行) ずつ足す: 明細の列と同じ名前の値を写す
-		private void add_spec_detail_rows(DataRow[] rows)
+		// 病名の欄: ペット保険とアニコム・iPet の一つ目、二つ目
+		private TextBox[] diagnosis_boxes()
 		{
-			C1.Win.C1FlexGrid.C1FlexGrid grid = this.c1fg_spec_detail;
-			foreach (DataRow row in rows)
-			{
-				int line = grid.Rows.Count;
-				grid.Rows.Count = line + 2;
-				for (int col = 0; col < grid.Cols.Count; col++)
-				{
-					string name = grid.Cols[col].Name;
-					if (!string.IsNullOrEmpty(name) && row.Table.Columns.Contains(name))
-					{
-						grid[line, col] = row[name];
-					}
-				}
-			}
-		}
-
-		// 明細書の二つの病名: ペット保険の欄、空ならアニコム・iPet の欄
-		private string[] get_diagnoses()
-		{
-			return new string[]
-			{
-				this.tbx_diagnosis1_pf.Text != "" ? this.tbx_diagnosis1_pf.Text : this.tbx_diagnosis1_anicom_ipet.Text,
-				this.tbx_diagnosis2_pf.Text != "" ? this.tbx_diagnosis2_pf.Text : this.tbx_diagnosis2_anicom_ipet.Text
-			};
-		}
-
-		private void set_diagnoses(string[] diagnoses)
-		{
-			this.tbx_diagnosis1_pf.Text = diagnoses[0];
-			this.tbx_diagnosis1_anicom_ipet.Text = diagnoses[0];
-			this.tbx_diagnosis2_pf.Text = diagnoses[1];
-			this.tbx_diagnosis2_anicom_ipet.Text = diagnoses[1];
+			return new TextBox[] { this.tbx_diagnosis1_pf, this.tbx_diagnosis1_anicom_ipet, this.tbx_diagnosis2_pf, this.tbx_diagnosis2_anicom_ipet };
 		}
 	}
 }

@@ -1,9 +1,6 @@
 using Microsoft.VisualBasic.CompilerServices;
 using System;
-using System.Collections.Generic;
 using System.Data;
-using System.Data.SqlClient;
-using System.Drawing;
 using System.Windows.Forms;
 
 namespace EvviZo
@@ -13,24 +10,10 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:1905 (Load): the spec sets (SET_ID, which the set list's double-click reads); a failed read leaves the list
-		// empty, as the fee tables do.
+		// .cs:1905 (Load): the spec sets.
 		private void load_set_spec()
 		{
-			DataTable sets = new DataTable();
-			try
-			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter("select * from " + global::w.ac.MST_SPECSET, global::w.ac.tsd))
-				{
-					adapter.Fill(sets);
-				}
-			}
-			catch (Exception ex)
-			{
-				ProjectData.SetProjectError(ex);
-				ProjectData.ClearProjectError();
-			}
-			UserCtrlEkarteAccount.ShowRows(this.c1fg_specset, sets.Select(), sets);
+			UserCtrlEkarteAccount.ShowSets(this.c1fg_specset);
 		}
 
 		// .cs:1907,2055 (Load, the fee display type chosen) and the display type's radios: the fees picked shown again.
@@ -48,7 +31,7 @@ namespace EvviZo
 				return;
 			}
 			DataRow row = spec.Rows[0];
-			this.set_diagnoses(new string[] { Conversions.ToString(row["diagnosis1"]), Conversions.ToString(row["diagnosis2"]) });
+			UserCtrlEkarteAccount.SetDiagnoses(this.diagnosis_boxes(), new string[] { Conversions.ToString(row["diagnosis1"]), Conversions.ToString(row["diagnosis2"]) });
 			this.tbx_onsetdate1_pf.Text = Conversions.ToString(row["onset_date1"]);
 			this.tbx_onsetdate2_pf.Text = Conversions.ToString(row["onset_date2"]);
 		}
@@ -57,7 +40,7 @@ namespace EvviZo
 		private void load_spec_detail(int flag_transfer)
 		{
 			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
-			this.add_spec_detail_rows(UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, flag_transfer).Select());
+			UserCtrlEkarteAccount.AddSpecDetailRows(this.c1fg_spec_detail, UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, flag_transfer).Select());
 			this.single_header(this.c1fg_spec_detail);
 		}
 

@@ -246,12 +246,12 @@ namespace EvviZo
 			_tbx_discount.Text = Conversions.ToString(ktn ? ksp : kso);
 		}
 
-		// 明細書ごとの値引の方法: この明細書 (kuf) の値引を金額と率 (discount_type が "%") で切り替える; 会計の値引 (ktn) は
+		// 明細書ごとの値引の方法: この明細書 (kuf) の値引を金額と率 (discount_type が率の印) で切り替える; 会計の値引 (ktn) は
 		// そのまま
 		private void btn_change_discount_by_spec_Click(object sender, EventArgs e)
 		{
-			kuf.discount_type = kuf.discount_type == "%" ? "" : "%";
-			if (kuf.discount_type == "%")
+			kuf.discount_type = kuf.discount_type == (string)global::g.kk.yzd() ? "" : (string)global::g.kk.yzd();
+			if (kuf.discount_type == (string)global::g.kk.yzd())
 			{
 				kuf.discount = Math.Min(kuf.discount, 100m);
 			}
@@ -261,7 +261,7 @@ namespace EvviZo
 		// 明細書ごとの値引の入力: 率は 0〜100、金額は正の数 (DiscountTextBox_Validating と同じ); 数でなければ知らせて元の値に戻す
 		private void DiscountBySpecTextBox_Validating(object sender, System.ComponentModel.CancelEventArgs e)
 		{
-			string text = _tbx_discount_by_spec.Text.Replace("%", "");
+			string text = _tbx_discount_by_spec.Text.Replace((string)global::g.kk.yzd(), "");
 			if (text == "")
 			{
 				kuf.discount = 0m;
@@ -269,7 +269,7 @@ namespace EvviZo
 			else if (wos(text))
 			{
 				int discount = Math.Abs(kyd(text));
-				kuf.discount = kuf.discount_type == "%" ? Math.Min(discount, 100) : discount;
+				kuf.discount = kuf.discount_type == (string)global::g.kk.yzd() ? Math.Min(discount, 100) : discount;
 			}
 			else
 			{
@@ -278,7 +278,7 @@ namespace EvviZo
 			ShowDiscountBySpec();
 		}
 
-		// 明細書ごとの値引の欄: 値引 (率なら % つき)
+		// 明細書ごとの値引の欄: 値引 (率なら率の印つき)
 		private void ShowDiscountBySpec()
 		{
 			_tbx_discount_by_spec.Text = Conversions.ToString(kuf.discount) + kuf.discount_type;
@@ -373,7 +373,14 @@ namespace EvviZo
 			item.karte_no = kue.aao;
 			item.visitor_id = -1;
 			item.spec_id = -1;
-			item.sheet_no = kui.FindAll(x => x.pet_id == kue.w).Count + 1;
+			item.sheet_no = 1;
+			foreach (FormAccount.AccountDataSet sheet in kui)
+			{
+				if (sheet.pet_id == kue.w)
+				{
+					item.sheet_no++;
+				}
+			}
 			item.ds_spec_ins = CreateSpecIns(item.sheet_no);
 			kui.Add(item);
 		}

@@ -213,13 +213,20 @@ namespace EvviZo
 			_pnl_payment_edit.Visible = false;
 		}
 
-		// .4.cs:664 (_cbbx_specselect_edit_disp SelectedIndexChanged): the chosen sheet's insurance data on the screen.
+		// .4.cs:664 (_cbbx_specselect_edit_disp SelectedIndexChanged): the sheet left keeps its insurance data (kuf), and
+		// the chosen sheet's is on the screen.
 		private void br(object sender, EventArgs e)
 		{
 			int index = krh.SelectedIndex;
 			if (index < 0 || index >= kui.Count)
 			{
 				return;
+			}
+			if (kuj <= kui.Count)
+			{
+				FormAccount.AccountDataSet accountDataSet = kui[kuj - 1];
+				accountDataSet.ds_spec_ins = kuf;
+				kui[kuj - 1] = accountDataSet;
 			}
 			kuj = index + 1;
 			kuf = kui[index].ds_spec_ins;

@@ -45,7 +45,7 @@ namespace EvviZo
 		// 前回の病名 (ペット保険の一つ目): このペットの前の明細書の病名と発症日
 		private void xu(object sender, EventArgs e)
 		{
-			DataTable last = this.GetLastSpec();
+			DataTable last = GetLastSpec(this._settings.w, this._specId);
 			if (last.Rows.Count > 0)
 			{
 				this.SetSpecText(this.tbx_diagnosis1_pf, Conversions.ToString(last.Rows[0]["diagnosis1"]));
@@ -154,75 +154,26 @@ namespace EvviZo
 		// 料金の検索 (TextChanged): 選べる料金のうち名前に入力を含むもの、空なら選べる料金の全て
 		private void xZ(object sender, EventArgs e)
 		{
-			DataRow[] rows = this._ryokinTable.Select("pick_flg = 1");
-			string word = this.tbx_search.Text.Trim();
-			if (word != "")
-			{
-				rows = Array.FindAll(rows, row => Conversions.ToString(row["ryokin_name"]).Contains(word));
-			}
-			this._pickedRows = rows;
-			this.a(rows);
+			this._pickedRows = FindFees(this._ryokinTable.Select("pick_flg = 1"), this.tbx_search.Text.Trim());
+			this.a(this._pickedRows);
 		}
 
-		// 写した明細の貼り付け: 写した先を確かめて明細の終わりに足す; 病名も貼るなら病名の欄にも
+		// 写した明細の貼り付け
 		private void xf(object sender, EventArgs e)
 		{
-			if (_copiedDetails.Count == 0)
+			if (this.TryLockSpec() && PasteDetails(this, this.c1fg_spec_detail, this._karteNo, this.DiagnosisBoxes()))
 			{
-				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(this);
-				return;
+				this.EditSpecEv?.Invoke(this._specId);
 			}
-			if (!this.TryLockSpec())
-			{
-				return;
-			}
-			DialogSpecDetailCopyPaste dialog = new DialogSpecDetailCopyPaste(1, _copiedDetails.Count, _copiedKarteNo, _copiedCustName, _copiedPetName, _copiedDiagnoses, _copiedKarteNo == this._karteNo);
-			if (dialog.ShowDialog(this) != DialogResult.Yes)
-			{
-				return;
-			}
-			foreach (object[] cells in _copiedDetails)
-			{
-				this.c1fg_spec_detail.AddItem(cells, this.c1fg_spec_detail.Rows.Count, 0);
-			}
-			if (dialog.cbx_paste_diagnosis.Checked)
-			{
-				this.SetDiagnoses(_copiedDiagnoses);
-			}
-			this.EditSpecEv?.Invoke(this._specId);
 		}
 
-		// 前回の明細: このペットの前の明細書の明細を確かめて足す (前が無ければ確認がそう言う)
+		// 前回の明細
 		private void xk(object sender, EventArgs e)
 		{
-			if (!this.TryLockSpec())
+			if (this.TryLockSpec() && AddLastSpec(this, this.c1fg_spec_detail, this._settings.w, this._specId, this._karteNo, this.lbl_pet_name.Text, this.DiagnosisBoxes()))
 			{
-				return;
+				this.EditSpecEv?.Invoke(this._specId);
 			}
-			DataTable last = this.GetLastSpec();
-			int lastSpecId = -1;
-			string consultDate = "";
-			string[] diagnoses = new string[] { "", "" };
-			DataTable details = new DataTable();
-			if (last.Rows.Count > 0)
-			{
-				DataRow spec = last.Rows[0];
-				lastSpecId = Conversions.ToInteger(spec["spec_id"]);
-				consultDate = Conversions.ToString(spec["consult_date"]);
-				diagnoses = new string[] { Conversions.ToString(spec["diagnosis1"]), Conversions.ToString(spec["diagnosis2"]) };
-				details = ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, lastSpecId);
-			}
-			DialogSpecDetailLastDo dialog = new DialogSpecDetailLastDo(lastSpecId, consultDate, this._karteNo, this.lbl_pet_name.Text, details.Rows.Count, diagnoses);
-			if (dialog.ShowDialog(this) != DialogResult.Yes)
-			{
-				return;
-			}
-			this.AddSpecDetailRows(details.Select());
-			if (dialog.cbx_paste_diagnosis.Checked)
-			{
-				this.SetDiagnoses(diagnoses);
-			}
-			this.EditSpecEv?.Invoke(this._specId);
 		}
 
 		// 料金の一覧とセットの一覧を切り替える
@@ -306,30 +257,10 @@ namespace EvviZo
 			}
 		}
 
-		// 明細の写し: 明細の行と、この明細書のカルテ番号・飼い主・ペット・病名 (貼り付けの確認に出す)
+		// 明細の写し
 		private void c8(object sender, EventArgs e)
 		{
-			C1FlexGrid grid = this.c1fg_spec_detail;
-			_copiedDetails.Clear();
-			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)
-			{
-				object[] cells = new object[grid.Cols.Count];
-				for (int col = 0; col < cells.Length; col++)
-				{
-					cells[col] = grid[row, col];
-				}
-				_copiedDetails.Add(cells);
-			}
-			if (_copiedDetails.Count == 0)
-			{
-				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(this);
-				return;
-			}
-			_copiedKarteNo = this._karteNo;
-			_copiedCustName = this._account == null ? "" : this._account.x + (string)global::g.kk.xtr() + this._account.mh;
-			_copiedPetName = this.lbl_pet_name.Text;
-			_copiedDiagnoses = this.GetDiagnoses();
-			new DialogSpecDetailCopyPaste(0, _copiedDetails.Count).ShowDialog(this);
+			CopyDetails(this, this.c1fg_spec_detail, this._karteNo, this._account, this.lbl_pet_name.Text, this.DiagnosisBoxes());
 		}
 
 		private void cb(object sender, EventArgs e)
@@ -392,7 +323,7 @@ namespace EvviZo
 		// 前回の病名 (アニコム・iPet): 前の明細書の二つの病名
 		private void xl(object sender, EventArgs e)
 		{
-			DataTable last = this.GetLastSpec();
+			DataTable last = GetLastSpec(this._settings.w, this._specId);
 			if (last.Rows.Count > 0)
 			{
 				this.SetSpecText(this.tbx_diagnosis1_anicom_ipet, Conversions.ToString(last.Rows[0]["diagnosis1"]));
@@ -447,7 +378,7 @@ namespace EvviZo
 		// 前回の病名 (ペット保険の二つ目)
 		private void xm(object sender, EventArgs e)
 		{
-			DataTable last = this.GetLastSpec();
+			DataTable last = GetLastSpec(this._settings.w, this._specId);
 			if (last.Rows.Count > 0)
 			{
 				this.SetSpecText(this.tbx_diagnosis2_pf, Conversions.ToString(last.Rows[0]["diagnosis2"]));
@@ -507,15 +438,15 @@ namespace EvviZo
 			}
 		}
 
-		// このペットの前の明細書 (消していないもので一番新しいもの); 無ければ行の無い表
-		private DataTable GetLastSpec()
+		// ペットの前の明細書 (消していないもので一番新しいもの); 無ければ行の無い表
+		internal static DataTable GetLastSpec(int petId, int specId)
 		{
 			DataTable last = new DataTable();
 			using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
 			{
-				SqlCommand cmd = new SqlCommand("select top 1 * from " + global::w.ac.TBL_SPEC + " where pet_id = @pet_id and spec_id <> @spec_id and delete_flg = 0 order by spec_id desc", cn);
-				cmd.Parameters.AddWithValue("@pet_id", this._settings.w);
-				cmd.Parameters.AddWithValue("@spec_id", this._specId);
+				SqlCommand cmd = new SqlCommand("select top 1 * from " + global::w.ac.TBL_SPEC + " where " + (string)global::g.kk.yha() + " = @pet_id and " + (string)global::g.kk.yhl() + " <> @spec_id and delete_flg = 0 order by " + (string)global::g.kk.yhl() + " desc", cn);
+				cmd.Parameters.AddWithValue("@pet_id", petId);
+				cmd.Parameters.AddWithValue("@spec_id", specId);
 				cn.Open();
 				last.Load(cmd.ExecuteReader());
 			}
@@ -530,14 +461,13 @@ namespace EvviZo
 			{
 				return;
 			}
-			this.AddSpecDetailRows(new DataRow[] { this._pickedRows[index] });
+			AddSpecDetailRows(this.c1fg_spec_detail, new DataRow[] { this._pickedRows[index] });
 			this.EditSpecEv?.Invoke(this._specId);
 		}
 
 		// 明細の終わりに一組 (明細の行とその注記の行) ずつ足す: 明細の列と同じ名前の値を写す
-		private void AddSpecDetailRows(DataRow[] rows)
+		internal static void AddSpecDetailRows(C1FlexGrid grid, DataRow[] rows)
 		{
-			C1FlexGrid grid = this.c1fg_spec_detail;
 			foreach (DataRow row in rows)
 			{
 				int line = grid.Rows.Count;
@@ -553,22 +483,117 @@ namespace EvviZo
 			}
 		}
 
-		// 明細書の二つの病名: ペット保険の欄、空ならアニコム・iPet の欄
-		private string[] GetDiagnoses()
+		// 料金のうち名前に語を含むもの
+		internal static DataRow[] FindFees(DataRow[] rows, string word)
 		{
-			return new string[]
+			List<DataRow> found = new List<DataRow>();
+			foreach (DataRow row in rows)
 			{
-				this.tbx_diagnosis1_pf.Text != "" ? this.tbx_diagnosis1_pf.Text : this.tbx_diagnosis1_anicom_ipet.Text,
-				this.tbx_diagnosis2_pf.Text != "" ? this.tbx_diagnosis2_pf.Text : this.tbx_diagnosis2_anicom_ipet.Text
-			};
+				if (Conversions.ToString(row["ryokin_name"]).Contains(word))
+				{
+					found.Add(row);
+				}
+			}
+			return found.ToArray();
 		}
 
-		private void SetDiagnoses(string[] diagnoses)
+		// 病名の欄: ペット保険とアニコム・iPet の一つ目、二つ目
+		private TextBox[] DiagnosisBoxes()
 		{
-			this.tbx_diagnosis1_pf.Text = diagnoses[0];
-			this.tbx_diagnosis1_anicom_ipet.Text = diagnoses[0];
-			this.tbx_diagnosis2_pf.Text = diagnoses[1];
-			this.tbx_diagnosis2_anicom_ipet.Text = diagnoses[1];
+			return new TextBox[] { this.tbx_diagnosis1_pf, this.tbx_diagnosis1_anicom_ipet, this.tbx_diagnosis2_pf, this.tbx_diagnosis2_anicom_ipet };
+		}
+
+		// 二つの病名を、それぞれペット保険とアニコム・iPet の欄に
+		internal static void SetDiagnoses(TextBox[] boxes, string[] diagnoses)
+		{
+			for (int i = 0; i < boxes.Length; i++)
+			{
+				boxes[i].Text = diagnoses[i / 2];
+			}
+		}
+
+		// 明細の写し: 明細の行と、明細書のカルテ番号・飼い主・ペット・病名 (ペット保険の欄、空ならアニコム・iPet の欄)
+		// (貼り付けの確認に出す)
+		internal static void CopyDetails(Control owner, C1FlexGrid grid, string karteNo, global::w.a account, string petName, TextBox[] diagnosisBoxes)
+		{
+			_copiedDetails.Clear();
+			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)
+			{
+				object[] cells = new object[grid.Cols.Count];
+				for (int col = 0; col < cells.Length; col++)
+				{
+					cells[col] = grid[row, col];
+				}
+				_copiedDetails.Add(cells);
+			}
+			if (_copiedDetails.Count == 0)
+			{
+				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(owner);
+				return;
+			}
+			_copiedKarteNo = karteNo;
+			_copiedCustName = account == null ? "" : account.x + (string)global::g.kk.xtr() + account.mh;
+			_copiedPetName = petName;
+			_copiedDiagnoses = new string[]
+			{
+				diagnosisBoxes[0].Text != "" ? diagnosisBoxes[0].Text : diagnosisBoxes[1].Text,
+				diagnosisBoxes[2].Text != "" ? diagnosisBoxes[2].Text : diagnosisBoxes[3].Text
+			};
+			new DialogSpecDetailCopyPaste(0, _copiedDetails.Count).ShowDialog(owner);
+		}
+
+		// 写した明細の貼り付け: 写した先を確かめて明細の終わりに足す; 病名も貼るなら病名の欄にも. 足せば true
+		internal static bool PasteDetails(Control owner, C1FlexGrid grid, string karteNo, TextBox[] diagnosisBoxes)
+		{
+			if (_copiedDetails.Count == 0)
+			{
+				new DialogSpecDetailCopyPaste(-1, 0).ShowDialog(owner);
+				return false;
+			}
+			DialogSpecDetailCopyPaste dialog = new DialogSpecDetailCopyPaste(1, _copiedDetails.Count, _copiedKarteNo, _copiedCustName, _copiedPetName, _copiedDiagnoses, _copiedKarteNo == karteNo);
+			if (dialog.ShowDialog(owner) != DialogResult.Yes)
+			{
+				return false;
+			}
+			foreach (object[] cells in _copiedDetails)
+			{
+				grid.AddItem(cells, grid.Rows.Count, 0);
+			}
+			if (dialog.cbx_paste_diagnosis.Checked)
+			{
+				SetDiagnoses(diagnosisBoxes, _copiedDiagnoses);
+			}
+			return true;
+		}
+
+		// 前回の明細: ペットの前の明細書の明細を確かめて足す (前が無ければ確認がそう言う); 病名も貼るなら病名の欄にも.
+		// 足せば true
+		internal static bool AddLastSpec(Control owner, C1FlexGrid grid, int petId, int specId, string karteNo, string petName, TextBox[] diagnosisBoxes)
+		{
+			DataTable last = GetLastSpec(petId, specId);
+			int lastSpecId = -1;
+			string consultDate = "";
+			string[] diagnoses = new string[] { "", "" };
+			DataTable details = new DataTable();
+			if (last.Rows.Count > 0)
+			{
+				DataRow spec = last.Rows[0];
+				lastSpecId = Conversions.ToInteger(spec[(string)global::g.kk.yhl()]);
+				consultDate = Conversions.ToString(spec[(string)global::g.kk.ahbi()]);
+				diagnoses = new string[] { Conversions.ToString(spec["diagnosis1"]), Conversions.ToString(spec["diagnosis2"]) };
+				details = ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, lastSpecId);
+			}
+			DialogSpecDetailLastDo dialog = new DialogSpecDetailLastDo(lastSpecId, consultDate, karteNo, petName, details.Rows.Count, diagnoses);
+			if (dialog.ShowDialog(owner) != DialogResult.Yes)
+			{
+				return false;
+			}
+			AddSpecDetailRows(grid, details.Select());
+			if (dialog.cbx_paste_diagnosis.Checked)
+			{
+				SetDiagnoses(diagnosisBoxes, diagnoses);
+			}
+			return true;
 		}
 	}
 }

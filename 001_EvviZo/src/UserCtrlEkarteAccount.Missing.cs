@@ -3,8 +3,6 @@ using System;
 using System.Collections.Generic;
 using System.Data;
 using System.Data.SqlClient;
-using System.Drawing;
-using System.Linq;
 using System.Windows.Forms;
 
 namespace EvviZo
@@ -40,9 +38,15 @@ namespace EvviZo
 			}
 		}
 
-		// .cs:2078 (LoadData): the spec sets (SET_ID, which the set list's double-click reads); a failed read leaves the
-		// list empty, as the fee masters do.
+		// .cs:2078 (LoadData): the spec sets.
 		private void xlh()
+		{
+			ShowSets(this.c1fg_specset);
+		}
+
+		// The spec sets in the list (SET_ID, which the set list's double-click reads); a failed read leaves the list empty,
+		// as the fee masters do.
+		internal static void ShowSets(C1.Win.C1FlexGrid.C1FlexGrid grid)
 		{
 			DataTable sets = new DataTable();
 			try
@@ -57,7 +61,7 @@ namespace EvviZo
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			ShowRows(this.c1fg_specset, sets.Select(), sets);
+			ShowRows(grid, sets.Select(), sets);
 		}
 
 		// .cs:2079 (LoadData): a stored spec's row (the lock and permission checks read it) and its diagnoses and onset
@@ -74,7 +78,7 @@ namespace EvviZo
 				return;
 			}
 			this._specRow = this._specTable.Rows[0];
-			this.SetDiagnoses(new string[] { Conversions.ToString(this._specRow["diagnosis1"]), Conversions.ToString(this._specRow["diagnosis2"]) });
+			SetDiagnoses(this.DiagnosisBoxes(), new string[] { Conversions.ToString(this._specRow["diagnosis1"]), Conversions.ToString(this._specRow["diagnosis2"]) });
 			this.tbx_onsetdate1_pf.Text = Conversions.ToString(this._specRow["onset_date1"]);
 			this.tbx_onsetdate2_pf.Text = Conversions.ToString(this._specRow["onset_date2"]);
 		}
@@ -87,7 +91,7 @@ namespace EvviZo
 				return;
 			}
 			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
-			this.AddSpecDetailRows(ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, this._specId).Select());
+			AddSpecDetailRows(this.c1fg_spec_detail, ReadBySpecId(global::w.ac.TBL_SPEC_DETAIL, this._specId).Select());
 			this.SetupDetailGrid(this.c1fg_spec_detail);
 		}
 
@@ -149,19 +153,12 @@ namespace EvviZo
 			{
 				return false;
 			}
-			DataTable details = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
-			{
-				SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.MST_SPECSET_DETAIL + " where SET_ID = @set_id", cn);
-				cmd.Parameters.AddWithValue("@set_id", set_id);
-				cn.Open();
-				details.Load(cmd.ExecuteReader());
-			}
+			DataTable details = ReadSetDetails(set_id);
 			if (details.Rows.Count == 0)
 			{
 				return false;
 			}
-			this.AddSpecDetailRows(details.Select());
+			AddSpecDetailRows(this.c1fg_spec_detail, details.Select());
 			this.EditSpecEv?.Invoke(this._specId);
 			return true;
 		}
@@ -203,7 +200,7 @@ namespace EvviZo
 				return false;
 			}
 			int line = this.c1fg_spec_detail.Rows.Count;
-			this.AddSpecDetailRows(new DataRow[] { fees[0] });
+			AddSpecDetailRows(this.c1fg_spec_detail, new DataRow[] { fees[0] });
 			if (this.c1fg_spec_detail.Cols.IndexOf("visit_flg") >= 0)
 			{
 				this.c1fg_spec_detail[line, "visit_flg"] = count;
@@ -234,12 +231,26 @@ namespace EvviZo
 			DataTable rows = new DataTable();
 			using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
 			{
-				SqlCommand cmd = new SqlCommand("select * from " + table + " where spec_id = @spec_id", cn);
+				SqlCommand cmd = new SqlCommand("select * from " + table + " where " + (string)global::g.kk.yhl() + " = @spec_id", cn);
 				cmd.Parameters.AddWithValue("@spec_id", specId);
 				cn.Open();
 				rows.Load(cmd.ExecuteReader());
 			}
 			return rows;
+		}
+
+		// The fees of a spec set.
+		internal static DataTable ReadSetDetails(object setId)
+		{
+			DataTable details = new DataTable();
+			using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
+			{
+				SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.MST_SPECSET_DETAIL + " where SET_ID = @set_id", cn);
+				cmd.Parameters.AddWithValue("@set_id", setId);
+				cn.Open();
+				details.Load(cmd.ExecuteReader());
+			}
+			return details;
 		}
 
 		// The details (a detail row and its note row, as SetupDetailGrid pairs them) in the order of the column's value in
@@ -261,13 +272,20 @@ namespace EvviZo
 				}
 				rows.Add(cells);
 			}
+			// Each pair goes after the pairs before it whose value is not greater (an insertion sort keeps equal values in
+			// their order).
 			List<int> pairs = new List<int>();
 			for (int first = 0; first < rows.Count; first += 2)
 			{
-				pairs.Add(first);
+				int at = pairs.Count;
+				while (at > 0 && SortValue(rows[pairs[at - 1]][key]) > SortValue(rows[first][key]))
+				{
+					at--;
+				}
+				pairs.Insert(at, first);
 			}
 			int line = grid.Rows.Fixed;
-			foreach (int first in pairs.OrderBy(p => Versioned.IsNumeric(rows[p][key]) ? Conversions.ToDouble(rows[p][key]) : double.MaxValue))
+			foreach (int first in pairs)
 			{
 				for (int row = first; row < Math.Min(first + 2, rows.Count); row++, line++)
 				{
@@ -277,6 +295,12 @@ namespace EvviZo
 					}
 				}
 			}
+		}
+
+		// A number sorts by its value, anything else after the numbers.
+		private static double SortValue(object value)
+		{
+			return Versioned.IsNumeric(value) ? Conversions.ToDouble(value) : double.MaxValue;
 		}
 	}
 }

@@ -191,7 +191,7 @@ namespace EvviZo.Tests.Jobs
 
 		// 明細書ごとの値引: its box takes the sheet's own discount and its button switches that discount from an amount to a
 		// rate (at most 100%); the account's discount method stays. A discount that is no number is told, and the sheet's
-		// discount stays.
+		// discount stays. With two sheets, the sheet left keeps its discount.
 		[Fact]
 		public void DiscountBySpecIsTheSheetsOwn()
 		{
@@ -202,16 +202,23 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Call(box, "OnValidating", new CancelEventArgs());
 			Assert.Equal(300m, Reflect.Get(Reflect.Get(screen, "kuf"), "discount"));
 			Press(screen, "_btn_change_discount_by_spec");
-			Assert.Equal("100%", box.Text);
 			using (ModalCloser closer = new ModalCloser())
 			{
 				box.Text = "1割";
 				Reflect.Call(box, "OnValidating", new CancelEventArgs());
 				Assert.Equal("MessageBoxForm", Assert.Single(closer.Seen).GetType().Name);
 			}
-			Assert.Equal("100%", box.Text);
-			Assert.Equal("%", Reflect.Get(Reflect.Get(screen, "kuf"), "discount_type"));
+			// The rate's mark is hidden text, which the box does not show.
+			Assert.Equal("100", box.Text);
+			Assert.Equal(global::g.kk.yzd(), Reflect.Get(Reflect.Get(screen, "kuf"), "discount_type"));
 			Assert.Equal(accountMethod, Reflect.Get(screen, "ktn"));
+			((System.Collections.Generic.List<FormAccount.AccountDataSet>)Reflect.Get(screen, "kui")).AddRange(new FormAccount.AccountDataSet[2]);
+			ComboBox sheet = (ComboBox)Reflect.Get(screen, "_cbbx_specselect_edit_disp");
+			sheet.Items.AddRange(new object[] { "1", "2" });
+			sheet.SelectedIndex = 1;
+			Assert.Equal("0", box.Text);
+			sheet.SelectedIndex = 0;
+			Assert.Equal("100", box.Text);
 		}
 
 		// The multi account's card company: the pets' amounts are counted again, as by its payment options.

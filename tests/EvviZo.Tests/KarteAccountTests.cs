@@ -213,22 +213,34 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(new[] { -1 }, edited);
 		}
 
-		// 並べ替え puts the details in the order of their group and keeps each detail with its note row.
+		// The search lists the fees, a double-click adds each to the details (its row and its note row), and 並べ替え puts
+		// them in the order of their group, each detail with its note.
 		[Fact]
 		public void PaneSortKeepsEachDetailWithItsNote()
 		{
 			UserCtrlEkarteAccount pane = new UserCtrlEkarteAccount(-1, "K-1", null, Pet());
+			DataTable fees = (DataTable)Reflect.Get(pane, "_ryokinTable");
+			fees.Columns.Add("ryokin_code", typeof(int));
+			fees.Columns.Add("ryokin_name", typeof(string));
+			fees.Columns.Add("pick_flg", typeof(int));
+			fees.Columns.Add("spec_gr_flg", typeof(int));
+			fees.Rows.Add(1301, "点滴注射", 1, 2);
+			fees.Rows.Add(1201, "皮下注射", 1, 1);
 			C1FlexGrid details = DetailsOf(pane);
 			details.Cols.Count = 4;
 			details.Cols[3].Name = "spec_gr_flg";
-			details.AddItem(new object[] { null, 1301, "点滴", 2 }, details.Rows.Count, 0);
-			details.AddItem(new object[] { null, null, "点滴の注記" }, details.Rows.Count, 0);
-			details.AddItem(new object[] { null, 1201, "皮下注射", 1 }, details.Rows.Count, 0);
-			details.AddItem(new object[] { null, null, "皮下注射の注記" }, details.Rows.Count, 0);
+			C1FlexGrid contents = (C1FlexGrid)Reflect.Get(pane, "c1fg_contents");
+			((TextBox)Reflect.Get(pane, "tbx_search")).Text = "注射";
+			for (int fee = 0; fee < 2; fee++)
+			{
+				contents.Row = contents.Rows.Fixed + fee;
+				Reflect.Call(contents, "OnMouseDoubleClick", new MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0));
+				details[details.Rows.Count - 1, "ryokin_name"] = "注記" + fee;
+			}
 
 			Reflect.Press(Reflect.Get(pane, "btn_sort_spec_detail"));
 
-			Assert.Equal(new object[] { "皮下注射", "皮下注射の注記", "点滴", "点滴の注記" }, Enumerable.Range(details.Rows.Fixed, 4).Select(r => details[r, "ryokin_name"]));
+			Assert.Equal(new object[] { "皮下注射", "注記1", "点滴注射", "注記0" }, Enumerable.Range(details.Rows.Fixed, 4).Select(r => details[r, "ryokin_name"]));
 		}
 
 		// The treatment entry's pane, for a new spec: 昨日 and the per-spec discount (then a rate, at most 100%) each take the spec's lock
