@@ -98,7 +98,6 @@ namespace EvviZo
 			this.lbl_warn_target.Name = "lbl_warn_target";
 			this.lbl_warn_target.Size = new System.Drawing.Size(200, 20);
 			this.lbl_warn_target.TabIndex = 2;
-			this.lbl_warn_target.Text = "日付を正しく入力してください";
 			//
 			// rbtn_range
 			//
@@ -168,7 +167,6 @@ namespace EvviZo
 			this.lbl_warn_range.Name = "lbl_warn_range";
 			this.lbl_warn_range.Size = new System.Drawing.Size(296, 20);
 			this.lbl_warn_range.TabIndex = 5;
-			this.lbl_warn_range.Text = "期間の日付を正しく入力してください";
 			//
 			// rbtn_all
 			//

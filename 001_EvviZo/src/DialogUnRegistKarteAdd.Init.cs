@@ -69,7 +69,6 @@ namespace EvviZo
 			this.lbl_warn_custnamesize.Name = "lbl_warn_custnamesize";
 			this.lbl_warn_custnamesize.Size = new System.Drawing.Size(312, 20);
 			this.lbl_warn_custnamesize.TabIndex = 4;
-			this.lbl_warn_custnamesize.Text = "飼主名が長すぎます";
 			//
 			// Label3
 			//
@@ -93,7 +92,6 @@ namespace EvviZo
 			this.lbl_warn_petnamesize.Name = "lbl_warn_petnamesize";
 			this.lbl_warn_petnamesize.Size = new System.Drawing.Size(312, 20);
 			this.lbl_warn_petnamesize.TabIndex = 7;
-			this.lbl_warn_petnamesize.Text = "ペット名が長すぎます";
 			//
 			// Label4
 			//

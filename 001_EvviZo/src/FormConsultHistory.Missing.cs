@@ -83,9 +83,13 @@ namespace EvviZo
 			}
 		}
 
-		// 8.Designer.cs:458
+		// 8.Designer.cs:458: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
 		private int a(EvviZo.DialogKyokenAddEdit p0)
 		{
+			if (!p0.exb)
+			{
+				return -1;
+			}
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 

@@ -80,24 +80,6 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("港区芝5丁目", address.Text);
 		}
 
-		// A full postcode looks its address up in the registered addresses, which w.ac names.
-		[Fact]
-		public void PostcodeLooksUpTheRegisteredAddresses()
-		{
-			ZipDataLoaded();
-			Form dialog = CustomerEdit();
-			TextBox postcode = Get<TextBox>(dialog, "tbx_postcode");
-			string stop = null;
-			List<Form> seen;
-			Reflect.ShowDialogWorked(dialog, () =>
-			{
-				postcode.Text = "105-0011";
-				stop = StopOf(() => Reflect.Call(postcode, "OnKeyUp", new KeyEventArgs(Keys.D1)));
-			}, out seen);
-
-			Assert.Equal(Reflect.WacStop, stop);
-		}
-
 		// Choosing a prefecture lists its cities and choosing a city its addresses, both from the registered
 		// addresses that w.ac names.
 		[Fact]

@@ -191,6 +191,34 @@ namespace EvviZo.Tests.Jobs
 			Assert.True(dialog.IsDisposed);
 		}
 
+		// 項目別検査 added in the dialog the karte opens, its closing joined as the karte joins it: the karte takes
+		// the entry (up to the day's consult, in w.ac) and ShowDialog returns to the karte's lines after it.
+		[Fact]
+		public void BloodExamAddedReturnsToTheKarte()
+		{
+			FormConsultHistory karte = OpenKarte();
+			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", karte.mta);
+			dialog.FormClosing += karte.frm_kensa_addedit_FormClosing;
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, dialog.btn_add.PerformClick, out List<Form> seen);
+
+			Assert.Empty(stops);
+			Assert.True(dialog.is_registered);
+		}
+
+		// The rabies entry of a chosen day, cancelled: the karte's closing finds nothing saved and shows no error.
+		[Fact]
+		public void RabiesEntryCancelledSavesNothing()
+		{
+			FormConsultHistory karte = OpenKarte();
+			DialogKyokenAddEdit dialog = (DialogKyokenAddEdit)Activator.CreateInstance(typeof(DialogKyokenAddEdit), Reflect.Any, null, new object[] { 7, "2027/02/10" }, null);
+			dialog.FormClosing += (FormClosingEventHandler)Delegate.CreateDelegate(typeof(FormClosingEventHandler), karte, "W");
+			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () => ((Button)Reflect.Get(dialog, "btn_cancel")).PerformClick(), out List<Form> seen);
+
+			Assert.Empty(stops);
+			Assert.DoesNotContain(seen, f => f.GetType().Name == "MessageBoxForm");
+			Assert.False(dialog.exb);
+		}
+
 		// A flea record entered on a chosen day goes back to the karte, which saves it on the day's consult
 		// (up to its connection, in w.ac); a record without its medicine stays in the dialog.
 		[Fact]

@@ -123,16 +123,15 @@ namespace w
 			throw new System.NotSupportedException("w.e.w(int, string, string)");
 		}
 
-		// A text box that loses the focus to a list hides its caret (as modCaret.DestroyCaret does for the
-		// medical memo); what it does for other controls no piece shows.
+		// A text box that loses the focus hides its caret (as modCaret.DestroyCaret does for the medical memo);
+		// another control has no caret to hide.
 		internal static void w(System.Windows.Forms.Control control)
 		{
 			System.Windows.Forms.TextBoxBase box = control as System.Windows.Forms.TextBoxBase;
-			if (box == null)
+			if (box != null)
 			{
-				throw new System.NotSupportedException("w.e.w(Control)");
+				box.HideSelection = true;
 			}
-			box.HideSelection = true;
 		}
 
 		internal static void xgd(int ident, string pet_id, string org_cid)

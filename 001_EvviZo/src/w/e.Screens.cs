@@ -106,10 +106,18 @@ namespace w
 			ShowVisitMemoList(customer_id);
 		}
 
-		// Releases a pop-up or dialog whose result the karte has read (as DropDownFilaria_FormClosed does with Dispose).
+		// Releases a pop-up or dialog whose result the karte has read (as DropDownFilaria_FormClosed does with Dispose);
+		// a modal dialog is released through its message queue, so that its ShowDialog ends first.
 		internal static void x(System.Windows.Forms.Form form)
 		{
-			form.Dispose();
+			if (form.Modal)
+			{
+				form.BeginInvoke(new MethodInvoker(form.Dispose));
+			}
+			else
+			{
+				form.Dispose();
+			}
 		}
 
 		/// <summary>
