@@ -64,7 +64,7 @@ namespace EvviZo
 		internal static object ConfirmCaption() { return "確認"; }
 		internal static object LastCommentSql1() { return "SELECT TOP 1 c.comment FROM "; }
 		internal static object LastCommentSql2() { return " c INNER JOIN "; }
-		internal static object LastCommentSql3() { return " h ON h.history_id = c.history_id WHERE h.pet_id = "; }
+		internal static object LastCommentSql3() { return " h ON h.history_id = c.history_id WHERE h.gairai_id = "; }
 		internal static object LastCommentSql4() { return " AND c.comment_date < '"; }
 		internal static object LastCommentSql5() { return "' ORDER BY c.comment_date DESC"; }
 		internal static object LastCommentColumn() { return "comment"; }

@@ -79,11 +79,12 @@ namespace w
 
             internal static void υ()
             {
-                dtClinicData = new DataTable();
+                DataTable table = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CLINIC, ac.tsd))
                 {
-                    adapter.Fill(dtClinicData);
+                    adapter.Fill(table);
                 }
+                dtClinicData = table;
             }
 
             internal static string bbcl()
