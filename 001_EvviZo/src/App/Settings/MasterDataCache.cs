@@ -170,17 +170,19 @@ namespace App.Settings
 
         internal static void LoadSettingTables()
         {
-            // Both tables are replaced before either query runs. After a failed Fill they are
-            // non-null, so the lazy null checks below will not reload them, and Rows[0] will
-            // throw.
-            MasterDataCache.mainTable = new DataTable();
-            MasterDataCache.secondaryTable = new DataTable();
+            // Both tables are filled into new instances and stored only after both queries
+            // succeed. After a failed Fill the fields keep their previous values, so the lazy
+            // null checks below can load them again.
+            DataTable main = new DataTable();
+            DataTable secondary = new DataTable();
             // SqlDataAdapter opens and closes the connection itself during Fill. The table name
             // from AppConfig is appended directly to the query text.
             SqlDataAdapter adapter = new SqlDataAdapter(ResourceStrings.SelectAllFromPrefix() + AppConfig.MainTableName, AppConfig.DbConnectionString);
-            adapter.Fill(MasterDataCache.mainTable);
+            adapter.Fill(main);
             adapter = new SqlDataAdapter(ResourceStrings.SelectAllFromPrefix() + AppConfig.SecondaryTableName, AppConfig.DbConnectionString);
-            adapter.Fill(MasterDataCache.secondaryTable);
+            adapter.Fill(secondary);
+            MasterDataCache.mainTable = main;
+            MasterDataCache.secondaryTable = secondary;
         }
 
         internal static bool IsDbFlagEnabled()
@@ -618,9 +620,9 @@ namespace App.Settings
                     Exception exception = exception1;
                     ProjectData.ClearProjectError();
                 }
-                // The separator is appended even to an empty value. So a non-empty block without
-                // the key yields just the separator, and the default folder below is not used.
-                if (!str3.EndsWith(ResourceStrings.PathSeparator()))
+                // The separator is appended only to a non-empty value. An empty value leaves the
+                // result empty, so the default folder below is used.
+                if ((Operators.CompareString(str3, "", false) != 0) && !str3.EndsWith(ResourceStrings.PathSeparator()))
                 {
                     str3 = str3 + ResourceStrings.PathSeparator();
                 }
@@ -632,7 +634,7 @@ namespace App.Settings
             }
             if (Operators.CompareString(str, "", false) == 0)
             {
-                // The default applies only when the block is empty or missing. It sits at the root
+                // The default applies when the block is empty or missing, or gives no path value. It sits at the root
                 // of the running assembly's drive; for example, an assembly under C:\app gives C:\
                 // plus the default folder.
                 str = Path.GetPathRoot(Assembly.GetExecutingAssembly().Location) + ResourceStrings.DefaultCoordFolder();
