@@ -18,6 +18,8 @@ namespace App.Settings
  /// </summary>
  internal partial class MasterDataCache
  {
+  private static bool masterLoadFailed;
+
   /// <summary>
   /// バージョン情報をチェックしリロードを行う
   /// </summary>
@@ -78,10 +80,14 @@ namespace App.Settings
         // reload, not just a newer value.
         if (string.CompareOrdinal(version, versionDB) != 0)
         {
+         masterLoadFailed = false;
          LoadMasterTable(kbn);
          // Writing the database version into the snapshot stops the same change from being
          // reloaded on every call.
-         row[0][(string)ResourceStrings.zzz()] = versionDB;
+         if (!masterLoadFailed)
+         {
+          row[0][(string)ResourceStrings.zzz()] = versionDB;
+         }
         }
        }
       }
@@ -221,6 +227,7 @@ namespace App.Settings
    }
    catch (Exception)
    {
+    masterLoadFailed = true;
    }
   }
 
@@ -486,14 +493,13 @@ namespace App.Settings
 
     string Director = MasterDataCache.GetDirectorLabel();
     // The label is padded to a width of 5 as measured by GetByteSizeFromString, so the names line
-    // up in a column. If a label measures more than 5, Strings.Space gets a negative count and
-    // throws.
-    ret_name.Add(Director + Strings.Space(5 - FileUtility.GetByteSizeFromString(Director)) + MasterDataCache.GetDirector());
+    // up in a column. If a label measures more than 5, no padding is added.
+    ret_name.Add(Director + Strings.Space(Math.Max(0, 5 - FileUtility.GetByteSizeFromString(Director))) + MasterDataCache.GetDirector());
 
     foreach (DataRow dr in MasterDataCache.dtStaff.Rows)
     {
      string ClinicName = Conversions.ToString(dr[(string)ResourceStrings.zdi()]);
-     ret_name.Add(ClinicName + Strings.Space(5 - FileUtility.GetByteSizeFromString(ClinicName)) + Conversions.ToString(dr[(string)ResourceStrings.aana()]));
+     ret_name.Add(ClinicName + Strings.Space(Math.Max(0, 5 - FileUtility.GetByteSizeFromString(ClinicName))) + Conversions.ToString(dr[(string)ResourceStrings.aana()]));
     }
     string[] ret = ret_name.ToArray();
     return ret;
