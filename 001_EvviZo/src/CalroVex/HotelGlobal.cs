@@ -619,10 +619,10 @@ namespace CalroVex
                 }
                 if (insPlanName != null && string.Compare(insPlanName, "", false) != 0)
                 {
-                    // The plan name is concatenated into the Select filter without quotes, so it
-                    // must be a value DataTable.Select can parse in that form. A name matching no
-                    // plan throws on [0], and insInfoTmpTable is assumed to be loaded already.
-                    int insPlanCode = Conversions.ToInteger(insPlanTmpTable.Select("PLAN_NM = " + insPlanName + " ")[0][DBFieldConst.CO_CODE]);
+                    // The plan name is quoted as a string literal in the Select filter. A name
+                    // matching no plan throws on [0], and insInfoTmpTable is assumed to be loaded
+                    // already.
+                    int insPlanCode = Conversions.ToInteger(insPlanTmpTable.Select("PLAN_NM = '" + Strings.Replace(insPlanName, "'", "''") + "' ")[0][DBFieldConst.CO_CODE]);
                     companyName = Conversions.ToString(insInfoTmpTable.Select("CO_CODE = " + Conversions.ToString(insPlanCode))[0][DBFieldConst.CO_NM]);
                 }
                 return companyName;
@@ -638,7 +638,7 @@ namespace CalroVex
                     HotelGlobal.LoadInsPlan();
                 }
                 // Unlike GetInsPlanNameByName, no match returns a rate of 0 instead of throwing.
-                DataRow[] dataTmpRows = insPlanTmpTable.Select("PLAN_NM = " + insPlanName + " ");
+                DataRow[] dataTmpRows = insPlanTmpTable.Select("PLAN_NM = '" + Strings.Replace(insPlanName, "'", "''") + "' ");
                 if (dataTmpRows.Length > 0)
                 {
                     rate = Conversions.ToInteger(dataTmpRows[0][DBFieldConst.INS_SMRC_RATE]);
@@ -656,7 +656,7 @@ namespace CalroVex
                 if (insPlanName != null && string.Compare(insPlanName, "", false) != 0)
                 {
                     // This lookup sits outside the try, so a plan name with no match still throws.
-                    int insPlanCode = Conversions.ToInteger(insPlanTmpTable.Select("PLAN_NM = " + insPlanName + " ")[0][DBFieldConst.CO_CODE]);
+                    int insPlanCode = Conversions.ToInteger(insPlanTmpTable.Select("PLAN_NM = '" + Strings.Replace(insPlanName, "'", "''") + "' ")[0][DBFieldConst.CO_CODE]);
                     try
                     {
                         DataRow[] rows = insInfoTmpTable.Select("CO_CODE = " + Conversions.ToString(insPlanCode));
@@ -843,7 +843,7 @@ namespace CalroVex
                 // null as less than "" and does not throw.
                 if ((startingStr != null) & (string.Compare(startingStr, "", false) != 0))
                 {
-                    DataRow[] rows = insPlanTmpTable.Select("PLAN_NM = " + startingStr + " ");
+                    DataRow[] rows = insPlanTmpTable.Select("PLAN_NM = '" + Strings.Replace(startingStr, "'", "''") + "' ");
                     if (rows.Length != 0)
                     {
                         // Rate is fee rate × serviceFee plus each tax rate × its tax amount; e.g.
@@ -879,7 +879,7 @@ namespace CalroVex
                 else
                 {
                     string codeStr = "";
-                    DataRow[] rows = insPlanTmpTable.Select("PLAN_NM = " + insPlanName + " ");
+                    DataRow[] rows = insPlanTmpTable.Select("PLAN_NM = '" + Strings.Replace(insPlanName, "'", "''") + "' ");
                     if (rows.Length != 0)
                     {
                         // The company code of the plan is returned, not a separate plan code
@@ -903,7 +903,7 @@ namespace CalroVex
                 else
                 {
                     string codeStr = "";
-                    DataRow[] rows = insPlanTmpTable.Select("PLAN_NM = " + insPlanName + " ");
+                    DataRow[] rows = insPlanTmpTable.Select("PLAN_NM = '" + Strings.Replace(insPlanName, "'", "''") + "' ");
                     if (rows.Length != 0)
                     {
                         codeStr = Conversions.ToString(rows[0][DBFieldConst.KEY_WORD]);
