@@ -9,12 +9,14 @@ namespace EvviZo
     {
         private double[] _xx;               // 近似曲線のX値
         private double[] _yy = null;        // 近似曲線のY値
+        private double _fixedY;             // 固定のY値
 
         /// <summary>
         /// Both Y points are the same value, which makes the line flat.
         /// </summary>
         public CustomTrendLine(double y)
         {
+            _fixedY = y;
             _yy = new double[] { y, y };
         }
 
@@ -40,6 +42,7 @@ namespace EvviZo
 
             // 近似曲線のデータは線形回帰等で生成したいXとYの値。
             _xx = new double[] { 0, x_max };    // X値（固定）
+            _yy = new double[] { _fixedY, _fixedY };
         }
 
         public double[] GetXValues()
