@@ -59,6 +59,7 @@ namespace EvviZo
                     VB.ProjectData.SetProjectError(exception1);
                     cmd.Transaction.Rollback();
                     cn.Close();
+                    System.Windows.Forms.MessageBox.Show(exception1.Message, this.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error);
                     VB.ProjectData.ClearProjectError();
                     return;
                 }
