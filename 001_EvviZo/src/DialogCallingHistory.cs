@@ -274,8 +274,8 @@ namespace EvviZo
 						+ DateAndTime.Now.ToString(Common.DATE_TIME_EFMT_DOT8)
 						+ "'" + ",";
 					exe_sql += "MAP_REGIST_ID,MAP_UPDATE_ID,TRIGGER_ID"
-				+ " FROM "
-				+ "WHERE SERIAL_NO = " + Conversions.ToString(cust_pkey);
+				+ " FROM " + Common.TBL_CUSTDATA
+				+ " WHERE SERIAL_NO = " + Conversions.ToString(cust_pkey);
 					cmd.CommandText = exe_sql;
 					cmd.Parameters.Clear();
 					cmd.ExecuteNonQuery();
