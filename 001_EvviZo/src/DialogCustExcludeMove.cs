@@ -173,14 +173,14 @@ namespace EvviZo
             // With the image-move box checked the move panel is shown and OK disabled even when
             // the target number is free; OK is re-enabled only when the box is unchecked and the
             // number is unused.
-            if (cbx_imagedel.Checked || DupicateCheck(Conversions.ToInteger(cust_no_movedest)))
+            if (cbx_imagedel.Checked || DupicateCheck(Conversions.ToInteger(num)))
             {
                 pnl_warn_move.Visible = true;
                 TabPage4.Controls.Add(pnl_warn_move);
                 btn_ok.Enabled = false;
                 // The duplicate query runs again here rather than reusing the result from the
                 // condition above, so each refresh opens the database connection up to twice.
-                if (DupicateCheck(Conversions.ToInteger(cust_no_movedest)))
+                if (DupicateCheck(Conversions.ToInteger(num)))
                 {
                     // 既に使われているΙＤだよ
                     lbl_warn_duplicate.Visible = true;
