@@ -2411,7 +2411,7 @@ namespace EvviZo
         private void CustNo_KeyUp(object sender, KeyEventArgs e)
         {
             TextBox objTarget = (TextBox) sender;
-            if ((objTarget.TextLength == global::w.ag.GetCustNoDigit()) && (Conversions.ToInteger(objTarget.Text) == 0))
+            if ((objTarget.TextLength == global::w.ag.GetCustNoDigit()) && Versioned.IsNumeric(objTarget.Text) && (Conversions.ToInteger(objTarget.Text) == 0))
             {
                 objTarget.Text = string.Format((string) global::g.kk.aboq() + Conversions.ToString(global::w.ag.GetCustNoDigit()) + (string) global::g.kk.abor(), 1);
                 objTarget.SelectionStart = objTarget.TextLength;
@@ -2532,7 +2532,7 @@ namespace EvviZo
                 }
                 else if (strArray[1].Length >= 5)
                 {
-                    string str5 = text.Substring(Conversions.ToInteger((string) global::g.kk.yif()), Conversions.ToInteger(""));
+                    string str5 = text.Replace((string) global::g.kk.yif(), "");
                     newValue = Strings.Left(str5, Strings.Len(str5) - 4) + (string) global::g.kk.yif() + Strings.Right(str5, 4);
                 }
                 else
@@ -3096,7 +3096,7 @@ namespace EvviZo
                     }
                     else if (strArray[1].Length >= 5)
                     {
-                        string str5 = text.Substring(Conversions.ToInteger((string) global::g.kk.yif()), Conversions.ToInteger(""));
+                        string str5 = text.Replace((string) global::g.kk.yif(), "");
                         newValue = Strings.Left(str5, Strings.Len(str5) - 4) + (string) global::g.kk.yif() + Strings.Right(str5, 4);
                     }
                     else
