@@ -2018,10 +2018,10 @@ namespace EvviZo {
             ParamGrid.MergedRanges.Add(range);
             range.Data = global::g.kk.zkd();
             range.StyleNew.TextAlign = C1.Win.C1FlexGrid.TextAlignEnum.LeftCenter;
-            for (int i = 0; i <= ParamGrid.Rows.Count - 1; i++) {
+            for (int i = 0; i <= ParamGrid.Rows.Count - 2; i++) {
                 if (i % 2 == 0) {
-                    // Merging row i with i+1 on the last even row reaches one past the end when
-                    // the row count is odd.
+                    // Row i is merged with row i+1; the loop stops before the last row so the
+                    // pair stays within the grid.
                     range = ParamGrid.GetCellRange(i, 0, i + 1, 0);
                     ParamGrid.MergedRanges.Add(range);
                 }
@@ -2303,13 +2303,12 @@ namespace EvviZo {
             if (byteCount <= pos1) {
                 result = (string)global::g.kk.zeb();
             } else if (byteCount > pos4) {
-                // Above 56 bytes, the pieces are joined in the order 46, 54, 48, 56, which is not
-                // ascending.
+                // Above 56 bytes, the pieces are joined in the order 46, 48, 54, 56.
                 result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos1))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos3))
-                    + (string)global::g.kk.zae()
                     + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos2))
+                    + (string)global::g.kk.zae()
+                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos3))
                     + (string)global::g.kk.zae()
                     + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos4));
             } else if (byteCount <= pos2) {
@@ -2319,9 +2318,9 @@ namespace EvviZo {
             } else if (byteCount <= pos4) {
                 result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos1))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos3))
-                    + (string)global::g.kk.zae()
                     + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos2))
+                    + (string)global::g.kk.zae()
+                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos3))
                     + (string)global::g.kk.zee();
             }
             return result;
