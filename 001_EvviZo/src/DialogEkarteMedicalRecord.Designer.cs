@@ -634,7 +634,7 @@ namespace EvviZo
 					SQL_str.Append((string)global::g.kk.zfh());
 					SQL_str.Append(Conversions.ToString(consult_num));
 					SQL_str.Append((string)global::g.kk.ypo() + Conversions.ToString(this.pet_id));
-					SQL_str.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.aytw()]) + (string)global::g.kk.ydw());
+					SQL_str.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.aytw()]).Replace("'", "''") + (string)global::g.kk.ydw());
 					SQL_str.Append((string)global::g.kk.zfi() + ((value1 != "") ? value1 : (string)global::g.kk.absg()) + (string)global::g.kk.ydw());
 					SQL_str.Append((string)global::g.kk.zfi() + ((value2 != "") ? value2 : (string)global::g.kk.absg()) + (string)global::g.kk.ydw());
 					SQL_str.Append((string)global::g.kk.zfi() + ((value3 != "") ? value3 : (string)global::g.kk.absg()) + (string)global::g.kk.ydw());
@@ -678,10 +678,10 @@ namespace EvviZo
 				sb.Append(Conversions.ToString(dr[(string)global::g.kk.ahax()]));
 				sb.Append((string)global::g.kk.ypo() + Conversions.ToString(this.pet_id));
 				sb.Append((string)global::g.kk.ypo() + ((kinsf_num != -1) ? Conversions.ToString(kinsf_num) : (string)global::g.kk.absg()));
-				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.ansg()]) + (string)global::g.kk.ydw());
-				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.ansh()]) + (string)global::g.kk.ydw());
-				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.ansi()]) + (string)global::g.kk.ydw());
-				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.aytv()]) + (string)global::g.kk.ydw());
+				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.ansg()]).Replace("'", "''") + (string)global::g.kk.ydw());
+				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.ansh()]).Replace("'", "''") + (string)global::g.kk.ydw());
+				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.ansi()]).Replace("'", "''") + (string)global::g.kk.ydw());
+				sb.Append((string)global::g.kk.zfi() + Conversions.ToString(dr[(string)global::g.kk.aytv()]).Replace("'", "''") + (string)global::g.kk.ydw());
 				sb.Append((string)global::g.kk.zfi() + DateTime.Now.ToString((string)global::g.kk.zfl()) + (string)global::g.kk.ydw());
 				sb.Append((string)global::g.kk.ycw());
 				sb.Append((string)global::g.kk.yqa());
