@@ -223,7 +223,7 @@ namespace EvviZo
 						SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
 						p_sqlcmd.CommandText = "update " + global::w.ac.wH + " set ";
 						p_sqlcmd.CommandText += "del_flg = 1 ";
-						p_sqlcmd.CommandText += "where pet_id = " + Conversions.ToString(p_schema_mst_id) + " and del_flg = 0;";
+						p_sqlcmd.CommandText += "where schema_mst_id = " + Conversions.ToString(p_schema_mst_id) + " and del_flg = 0;";
 						p_sqlcmd.ExecuteNonQuery();
 					}
 				}
