@@ -279,7 +279,7 @@ namespace EvviZo
 
         private void btn_cancel_Click(object sender, EventArgs e)
         {
-            if (m_treat_edited || m_use_account)
+            if (m_treat_edited || IsPsEdited() || m_use_account)
             {
                 string msg = "";
                 if (m_treat_edited)
