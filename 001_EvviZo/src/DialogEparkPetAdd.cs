@@ -510,7 +510,7 @@ namespace EvviZo
                 {
                     // Only the first part is range-checked here. The whole text must still pass
                     // IsDate, so for example a non-numeric month still ends in the format error.
-                    if (Versioned.IsNumeric(array[0]))
+                    if (Versioned.IsNumeric(array[0]) && array[0].Length < 10)
                     {
                         int num2 = Conversions.ToInteger(array[0]);
                         if (num2 >= 1950 & num2 <= 2050)
