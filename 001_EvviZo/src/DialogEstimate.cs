@@ -2771,8 +2771,9 @@ namespace EvviZo
                 string str = string.Concat(textArray);
                 using (SqlDataAdapter adapter = new SqlDataAdapter(str, AppSettingInfo.HnkSQLConnector))
                 {
-                    // Fill appends to dtRyokinPublicConsts without clearing it first, so rows from
-                    // an earlier call stay and fnk_showRows sees them again.
+                    // dtRyokinPublicConsts is cleared before Fill, so fnk_showRows sees only the
+                    // rows of this call.
+                    this.dtRyokinPublicConsts.Clear();
                     adapter.Fill(this.dtRyokinPublicConsts);
                 }
                 this.fnk_showRows(this.dtRyokinPublicConsts);
@@ -2821,6 +2822,7 @@ namespace EvviZo
                 string str = string.Concat(textArray);
                 using (SqlDataAdapter adapter = new SqlDataAdapter(str, AppSettingInfo.HnkSQLConnector))
                 {
+                    this.dtRyokinPublicConsts.Clear();
                     adapter.Fill(this.dtRyokinPublicConsts);
                 }
                 this.fnk_showRows(this.dtRyokinPublicConsts);
