@@ -2053,9 +2053,9 @@ namespace EvviZo
 					}
 					else
 					{
-						// This branch converts the raw text, not the stripped one. A full date
-						// with the marker attached passes IsDate but can fail here.
-						textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)kk.ydn());
+						// This branch converts the stripped text, so a full date with the marker
+						// attached converts the same way it passed IsDate.
+						textBox.Text = Conversions.ToDate(textBox.Text.Replace((string)kk.axdg(), "")).ToString((string)kk.ydn());
 					}
 				}
 				else
