@@ -600,27 +600,27 @@ namespace EvviZo
                 {
                     if (Versioned.IsNumeric(text2) && Versioned.IsNumeric(text4))
                     {
-                        if (num < Conversions.ToDouble(text2))
+                        if (num < Conversions.ToDouble(text4))
                         {
                             result = -1;
                         }
-                        else if (num > Conversions.ToDouble(text4))
+                        else if (num > Conversions.ToDouble(text2))
                         {
                             result = 1;
                         }
                     }
                     else if (Operators.CompareString(text2, "", false) == 0 & Versioned.IsNumeric(text4))
                     {
-                        if (num > Conversions.ToDouble(text4))
+                        if (num < Conversions.ToDouble(text4))
                         {
-                            result = 1;
+                            result = -1;
                         }
                     }
                     else if (Versioned.IsNumeric(text2) & Operators.CompareString(text4, "", false) == 0)
                     {
-                        if (num < Conversions.ToDouble(text2))
+                        if (num > Conversions.ToDouble(text2))
                         {
-                            result = -1;
+                            result = 1;
                         }
                     }
                 }
