@@ -485,14 +485,14 @@ namespace EvviZo
 			return null;
 
 		// 受診記録側のみで重複した患者の当日データを追加
-		if (dupeDt.Rows.Count > 0 && customerArr.Count == 0)
+		if (dupeDt.Rows.Count > 0)
 		{
 			List<string> treatCustomerArr = new List<string>();
 			foreach (DataRow treatRow in dupeDt.Rows)
 			{
 				// Each ID is listed once, so its rows from today are imported only once.
 				string customerId = Conversions.ToString(treatRow[Module1.PATIENT_ID_COL]);
-				if ((treatCustomerArr.Contains(customerId) == false))
+				if ((treatCustomerArr.Contains(customerId) == false) && (customerArr.Contains(customerId) == false))
 					treatCustomerArr.Add(customerId);
 			}
 			foreach (string customerId in treatCustomerArr)
@@ -576,6 +576,8 @@ namespace EvviZo
 			// uses that ID to bring the window forward, so the paste keys reach the spreadsheet
 			// and not this dialog.
 			int ret = Interaction.Shell(Module1.EXCEL_PATH, AppWinStyle.NormalFocus, false, -1);
+			using (Process excelProcess = Process.GetProcessById(ret))
+				excelProcess.WaitForInputIdle();
 			Interaction.AppActivate(ret);
 			System.Windows.Forms.SendKeys.Send(Module1.CTRL_V);
 
