@@ -1719,8 +1719,8 @@ namespace EvviZo
             // customer_no_splitdest with a resource string appended, so the renamed files carry
             // that combined form and not the bare typed number.
             this.move_pet(source.aao, customer_no_splitdest + (string)ResourceStrings.alxf());
-            // is_splite is set even when some renames did not happen, because move_pet swallows
-            // every exception and always returns normally.
+            // is_splite is set only when move_pet returns normally; a failed rename throws before
+            // this line is reached.
             is_splite = true;
         }
 
@@ -1747,9 +1747,9 @@ namespace EvviZo
         // ファイル名の顧客コードを付け替えてファイルを移動する
         private void move_pet(string strSrcCustomercode, string strDestCustomerCode)
         {
-            // Any exception from Exists or Move lands in the empty catch and ends the method. The
-            // remaining renames are skipped and the caller gets no sign of it. Files renamed
-            // before the failure keep the destination code, and later ones keep the source code.
+            // Any exception from Exists or Move ends the method and is passed on to the caller.
+            // The remaining renames are skipped. Files renamed before the failure keep the
+            // destination code, and later ones keep the source code.
             // The four kinds are always tried in the order ykf, ykg, ykh, yki.
             try
             {
@@ -1782,6 +1782,7 @@ namespace EvviZo
             }
             catch (Exception)
             {
+                throw;
             }
         }
 
