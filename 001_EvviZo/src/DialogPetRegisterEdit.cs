@@ -982,13 +982,12 @@ namespace EvviZo
 							DialogDefault dialogDefault = new DialogDefault((string)global::g.kk.abmy(), (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Information);
 							dialogDefault.ShowDialog(this);
 							textBox.Focus();
-							// m_prev_date is restored here, not m_prev_embed_date, which the Enter
-							// handler sets; whatever m_prev_date holds at this point becomes the
-							// field's text.
-							textBox.Text = m_prev_date;
+							// m_prev_embed_date, which the Enter handler sets, is restored here and
+							// becomes the field's text.
+							textBox.Text = m_prev_embed_date;
 							// The caret is moved to the end only when the restored text is
 							// non-empty.
-							if (Operators.CompareString(m_prev_date, "", TextCompare: false) != 0)
+							if (Operators.CompareString(m_prev_embed_date, "", TextCompare: false) != 0)
 							{
 								textBox.SelectionStart = textBox.Text.Length;
 							}
@@ -1002,7 +1001,7 @@ namespace EvviZo
 					break;
 				case 1:
 				case 2:
-					if (Versioned.IsNumeric(parts[0]))
+					if (Versioned.IsNumeric(parts[0]) && parts[0].Length < 10)
 					{
 						int year2 = Conversions.ToInteger(parts[0]);
 						if (year2 >= 1950 && year2 <= 2050)
@@ -1031,8 +1030,8 @@ namespace EvviZo
 							DialogDefault dialogDefault2 = new DialogDefault((string)global::g.kk.abmy(), (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Information);
 							dialogDefault2.ShowDialog(this);
 							textBox.Focus();
-							textBox.Text = m_prev_date;
-							if (Operators.CompareString(m_prev_date, "", TextCompare: false) != 0)
+							textBox.Text = m_prev_embed_date;
+							if (Operators.CompareString(m_prev_embed_date, "", TextCompare: false) != 0)
 							{
 								textBox.SelectionStart = textBox.Text.Length;
 							}
@@ -1053,8 +1052,8 @@ namespace EvviZo
 				string message = (string)global::g.kk.avlk() + DateAndTime.Today.ToString((string)global::g.kk.aldw()) + (string)global::g.kk.avll() + DateAndTime.Today.ToString((string)global::g.kk.abna()) + (string)global::g.kk.avll() + DateAndTime.Today.ToString((string)global::g.kk.ydn()) + (string)global::g.kk.avlm() + DateAndTime.Today.ToString((string)global::g.kk.abgt()) + (string)global::g.kk.abnc();
 				MessageBox.Show(message, (string)global::g.kk.yxp(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				textBox.Focus();
-				textBox.Text = m_prev_date;
-				if (Operators.CompareString(m_prev_date, "", TextCompare: false) != 0)
+				textBox.Text = m_prev_embed_date;
+				if (Operators.CompareString(m_prev_embed_date, "", TextCompare: false) != 0)
 				{
 					textBox.SelectionStart = textBox.Text.Length;
 				}
