@@ -355,12 +355,20 @@ namespace EvviZo
 
 		private void SetPointText(System.Windows.Forms.TextBox tbx, string text)
 		{
-			if (!decimal.TryParse(text, out pt_service)) {
-				pt_service = 0m;
+			decimal value;
+			if (!decimal.TryParse(text, out value)) {
+				value = 0m;
 			}
-			if (pt_service <= 99999m & !pt_service.ToString((string)AppStrings.PointFormat()).Equals(tbx.Text)) {
+			if (value <= 99999m) {
+				if (tbx == tbx_use) {
+					pt_use = value;
+				} else {
+					pt_service = value;
+				}
+			}
+			if (value <= 99999m & !value.ToString((string)AppStrings.PointFormat()).Equals(tbx.Text)) {
 				int pos = tbx.SelectionStart;
-				tbx.Text = pt_service.ToString((string)AppStrings.PointFormat());
+				tbx.Text = value.ToString((string)AppStrings.PointFormat());
 				if (pos > tbx.Text.Length) {
 					tbx.SelectionStart = pos;
 				} else {
