@@ -321,8 +321,8 @@ namespace EvviZo
                 }
                 int num7 = Conversions.ToInteger(dr[(string)global::g.kk.aubn()]);
                 footer.Fields[(string)global::g.kk.yim()].Text = num7.ToString((string)global::g.kk.yie());
-                // The last line simply repeats num2, which was already shown in the avfr field.
-                int num8 = checked(num2);
+                // The last line shows num2 minus the insurance amount num7 shown just above.
+                int num8 = checked(num2 - num7);
                 footer.Fields[(string)global::g.kk.yik()].Text = num8.ToString((string)global::g.kk.yie());
             }
             else
