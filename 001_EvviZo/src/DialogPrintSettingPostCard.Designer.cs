@@ -545,7 +545,7 @@ namespace EvviZo
                         papersizeTmp = tempPaperSizeLoopVariable_papersizeTmp;
                         if ((papersizeTmp.PaperName == this.prop_string_amPrinterSetting))
                         {
-                            printersettings.DefaultPageSettings.PaperSize = papersizeTmp;
+                            utyprint.DefaultPageSettings.PaperSize = papersizeTmp;
                             break;
                         }
                     }
@@ -555,25 +555,25 @@ namespace EvviZo
                         papersourceTmp = tempPaperSourceLoopVariable_papersourceTmp;
                         if ((papersourceTmp.SourceName == this.prop_string_amPapersource))
                         {
-                            printersettings.DefaultPageSettings.PaperSource = papersourceTmp;
+                            utyprint.DefaultPageSettings.PaperSource = papersourceTmp;
                             break;
                         }
                     }
                     if ((this.prop_string_amPrinterLandscape == clsConstJournal.to_mstat))
                     {
-                        printersettings.DefaultPageSettings.Landscape = true;
+                        utyprint.DefaultPageSettings.Landscape = true;
                     }
                     else
                     {
-                        printersettings.DefaultPageSettings.Landscape = false;
+                        utyprint.DefaultPageSettings.Landscape = false;
                     }
                     if ((this.prop_string_amPrinterColor == clsConstJournal.to_mstat))
                     {
-                        printersettings.DefaultPageSettings.Color = true;
+                        utyprint.DefaultPageSettings.Color = true;
                     }
                     else
                     {
-                        printersettings.DefaultPageSettings.Color = false;
+                        utyprint.DefaultPageSettings.Color = false;
                     }
 
                     utyprint.DefaultPageSettings.PrinterSettings = printersettings;
