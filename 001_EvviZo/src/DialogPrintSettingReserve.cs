@@ -181,11 +181,11 @@ namespace EvviZo
                 if (top < minTop)
                     top = minTop;
 
-                // 297 is used here as the page height in millimetres. What remains below the
-                // printable area is the unprintable bottom strip.
-                double minBottom = 297f - areaMm.Y - areaMm.Height;
+                // The page height in millimetres comes from the page bounds. What remains below
+                // the printable area is the unprintable bottom strip.
+                double minBottom = doc.DefaultPageSettings.Bounds.Height * 0.254 - areaMm.Y - areaMm.Height;
                 if (bottom < minBottom)
-                    bottom = 0d;
+                    bottom = minBottom;
 
                 // Converts back to hundredths of an inch with rounding. Under checked, a value too
                 // large for int throws and ends up in the catch below.
