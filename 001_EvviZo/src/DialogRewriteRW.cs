@@ -556,7 +556,7 @@ namespace EvviZo
 
 								// checked throws OverflowException if the configured retry count
 								// is outside 0 to 255.
-								intRet = v.CRWLSetRetry(ref RSP[1], checked((byte)v.ComParaRW.Retry));
+								intRet = v.CRWLSetRetry(ref RSP[0], checked((byte)v.ComParaRW.Retry));
 								if (intRet != 0)
 								{
 									System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
