@@ -35,6 +35,7 @@ namespace EvviZo
         {
             // The close button also ends up here through Close(). The flag ensures CRWTerminate
             // runs once per activation.
+            this.StopReadTimer();
             if (global::w.v.sBln_DLLActiveFlag)
             {
                 global::w.v.CRWTerminate();
