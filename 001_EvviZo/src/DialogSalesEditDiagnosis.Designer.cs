@@ -346,6 +346,7 @@ namespace EvviZo
             // 
             this.AutoScaleBaseSize = new System.Drawing.Size(5, 13);
             this.ClientSize = new System.Drawing.Size(688, 282);
+            this.Controls.Add(this.GroupBox4);
             this.Controls.Add(this.GroupBox3);
             this.Controls.Add(this.pnl_diag_pf);
             this.Controls.Add(this.pnl_diag);
