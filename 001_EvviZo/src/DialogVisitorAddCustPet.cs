@@ -73,8 +73,8 @@ namespace EvviZo
                     //飼主の苗字と名前をスペースでつないで表示する
                     lbl_cust_name.Text = Conversions.ToString(row[g.TBL_CUST_NAME_FAMILY]) + g.SPACE + Conversions.ToString(row[g.TBL_CUST_NAME_FIRST]);
 
-                    // customer_id keeps the last matched id. A later miss or wrong-length entry
-                    // clears the name label but leaves this value as it was.
+                    // customer_id holds the last matched id. A later miss or wrong-length entry
+                    // clears it along with the name label.
                     customer_id = Conversions.ToString(row[g.TBCUSTID]);
                     lbl_warn_cust_no_notexist.Visible = false;
                 }
@@ -82,6 +82,7 @@ namespace EvviZo
                 {
                     //0件の場合は姓名のTBには何もうつさない
                     lbl_cust_name.Text = "";
+                    customer_id = "";
 
                     //存在しない飼い主番号が入力された飼主名のところに表示
                     lbl_warn_cust_no_notexist.Text = g.CUST_NO_NOTEXIST;
@@ -94,6 +95,7 @@ namespace EvviZo
             {
                 //ハイフン等がまじっていたら飼い主名には何もうつさない
                 lbl_cust_name.Text = "";
+                customer_id = "";
 
                 //飼い主番号が決められた桁数じゃなかったら飼い主名のところに警告をうつす
                 lbl_warn_cust_no_notexist.Text = Conversions.ToString(w.GetCustNoDigit()) + g.CUST_NO_WRONG_DIGIT;
