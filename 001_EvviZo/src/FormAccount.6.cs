@@ -66,7 +66,7 @@ namespace EvviZo
 					{
 						// The value is made numeric with ToNumber, which gives 0 for text it
 						// cannot parse. So only a parsable non-zero value gets the krt style.
-						if (ToNumber(c1FlexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), "")) != 0)
+						if (ToNumber(System.Convert.ToString(c1FlexGrid[e.Row, e.Col]).Replace((string)global::g.kk.yzd(), "")) != 0)
 						{
 							e.Style = c1FlexGrid.Styles[krt];
 						}
@@ -99,7 +99,7 @@ namespace EvviZo
 				e.DrawCell();
 				string text = (string)global::g.kk.zcy() + Conversions.ToString(e.Row);
 				string text2 = (string)global::g.kk.zcz() + c1FlexGrid.Cols[e.Col].Name;
-				string text3 = (string)global::g.kk.zda() + c1FlexGrid[e.Row, e.Col].ToString();
+				string text3 = (string)global::g.kk.zda() + System.Convert.ToString(c1FlexGrid[e.Row, e.Col]);
 				string text4 = text + (string)global::g.kk.ypo() + text2 + (string)global::g.kk.ypo() + text3 + (string)global::g.kk.ypq() + ex2.Message + (string)global::g.kk.ypq() + ex2.StackTrace + (string)global::g.kk.ypq();
 				S(text4);
 				ProjectData.ClearProjectError();
