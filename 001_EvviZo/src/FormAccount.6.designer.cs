@@ -117,6 +117,7 @@ namespace EvviZo
 					ProjectData.SetProjectError(ex);
 					command.Transaction.Rollback();
 					ProjectData.ClearProjectError();
+					throw;
 				}
 				connection.Close();
 			}
