@@ -332,7 +332,8 @@ namespace EvviZo
                         // the selection. Passing the result through ToInteger drops leading zeros
                         // and normalises the number. The conversion throws if the result is not
                         // numeric.
-                        textbox_.Text = Conversions.ToInteger(g.kk.ylh() + textbox_.Text.Substring(textbox_.SelectionStart + textbox_.SelectionLength)).ToString();
+                        var rest_ = textbox_.Text.Substring(textbox_.SelectionStart + textbox_.SelectionLength);
+                        textbox_.Text = rest_.Equals("") ? (string)g.kk.ylh() : Conversions.ToInteger(g.kk.ylh() + rest_).ToString();
                     }
                     textbox_.SelectionStart = textbox_.TextLength;
                 }
