@@ -227,89 +227,89 @@ namespace EvviZo
             string IrohaSetting = "";
 
             Color cl = cls_Glb.xja();
-            // The color is written as "&H00" followed by the R, G and B channels as decimal
-            // numbers in that order.
-            string dr = "&H00" + cl.R
-                        + cl.G
-                        + cl.B;
+            // The color is written as "&H00" followed by the R, G and B channels as two-digit
+            // hexadecimal numbers in that order.
+            string dr = "&H00" + cl.R.ToString("X2")
+                        + cl.G.ToString("X2")
+                        + cl.B.ToString("X2");
             IrohaSetting += "apSectionPage=" + "0" + ";";
             IrohaSetting += "apFieldName=値引消費税_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "値引消費税(数値)" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=消費税計_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "消費税計(数値)" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=税込額計_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "税込額計(数値)" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=ご請求額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "ご請求額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=合計_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "総額(円)" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=値引額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "値引額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=小計_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "小計" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=消費税直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "消費税(数値)" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=税込額直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "税込金額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=項目Ｎｏ_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "項目No" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=項目名_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "項目名" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=単価_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "単価" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=数量_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "数量" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=金額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "金額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=税_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "税" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=項目No_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "項目No" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=項目名直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "項目名" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=単価直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "単価" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=数量直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "数量" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=金額直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "金額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=税直_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "税" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=ページ_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
 
             IrohaSetting += "apSectionPage=" + kvo + ";";
             IrohaSetting += "apFieldName=顧客ＩＤ_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "顧客ID" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=顧客名_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=備考_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=ご請求額２_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "ご請求額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=作成日_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "作成日" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=項目名２_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=前回請求額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "前回請求額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=入金額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "入金額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=繰越額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "繰越額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=合計請求額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "合計請求額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=合計請求額２_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "合計請求額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=ご入金額_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "ご入金額" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=請求日_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "請求日" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=請求先郵便番号_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=請求住所_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=請求先情報_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "" + ";";
-            IrohaSetting += "apFieldAlignment=1";
+            IrohaSetting += "apFieldAlignment=1;";
             IrohaSetting += "apFieldName=口座情報_ラベル" + ";" + "apFieldForeColor=" + dr + ";" + "apFieldText=" + "お支払先" + ";";
 
             // The whole script is assigned in a single step, so the order of the entries above is
@@ -457,7 +457,7 @@ namespace EvviZo
                             break;
                         }
                     }
-                    prnSettings.DefaultPageSettings.Landscape = fland == cls_Glb.const_Color;
+                    prnSettings.DefaultPageSettings.Landscape = fland == cls_Glb.const_Landscape;
                     prnSettings.DefaultPageSettings.Color = fcolor == cls_Glb.const_Color;
 
                     pd.DefaultPageSettings.PrinterSettings = prnSettings;
