@@ -493,12 +493,13 @@ namespace EvviZo
                 {
                     ProjectData.SetProjectError(ex);
                     var ex2 = ex;
+                    MessageBox.Show(ex2.Message);
                     ProjectData.ClearProjectError();
                 }
 
                 try
                 {
-                    sqlCom.CommandText = "SELECT DISTINCT PETID,PETNAME,CREATED_AT,KIND,STAFF_ID FROM " + TSD_DB.TBL_CONSULT_HISTORY + " JOIN " + TSD_DB.TBL_PETDATA + " ON (PET_ID = PETID) WHERE CREATED_AT >= @beginday AND CREATED_AT <= @endday AND KIND NOT LIKE '%都度%'";
+                    sqlCom.CommandText = "SELECT DISTINCT PETID,PETNAME,FIRSTVISIT,CREATED_AT,KIND,STAFF_ID FROM " + TSD_DB.TBL_CONSULT_HISTORY + " JOIN " + TSD_DB.TBL_PETDATA + " ON (PET_ID = PETID) WHERE CREATED_AT >= @beginday AND CREATED_AT <= @endday AND KIND NOT LIKE '%都度%'";
                     using (var sqlres = sqlCom.ExecuteReader())
                     {
                         // データ取得
@@ -507,7 +508,7 @@ namespace EvviZo
                             while (sqlres.Read())
                             {
                                 var id = Conversions.ToInteger(sqlres["PETID"]);
-                                var petname = Conversions.ToString(sqlres["FIRSTVISIT"]);
+                                var petname = Conversions.ToString(sqlres["PETNAME"]);
                                 if (!petid_list.Contains(id))
                                 {
                                     petid_list.Add(id);
@@ -533,7 +534,7 @@ namespace EvviZo
                 }
                 try
                 {
-                    sqlCom.CommandText = "SELECT DISTINCT PETID,PETNAME,VISIT_AT AS HAPPYCALLDAY,KIND,STAFF_ID FROM " + TSD_DB.TBL_VISITOR + " JOIN " + TSD_DB.TBL_PETDATA + " ON (PET_ID = PETID) WHERE VISIT_AT >= @beginday AND VISIT_AT <= @endday AND KIND NOT LIKE '%都度%'";
+                    sqlCom.CommandText = "SELECT DISTINCT PETID,PETNAME,FIRSTVISIT,VISIT_AT AS HAPPYCALLDAY,KIND,STAFF_ID FROM " + TSD_DB.TBL_VISITOR + " JOIN " + TSD_DB.TBL_PETDATA + " ON (PET_ID = PETID) WHERE VISIT_AT >= @beginday AND VISIT_AT <= @endday AND KIND NOT LIKE '%都度%'";
                     using (var sqlres = sqlCom.ExecuteReader())
                     {
                         // データ取得
@@ -568,7 +569,7 @@ namespace EvviZo
 
                 try
                 {
-                    sqlCom.CommandText = "SELECT DISTINCT PETID,PETNAME,SLIP_DATE,KIND,STAFF_ID FROM " + TSD_DB.TBL_SALES + " LEFT JOIN " + TSD_DB.TBL_PETDATA + " ON (PET_ID = PETID) WHERE SLIP_DATE >= @beginday AND SLIP_DATE <= @endday AND KIND NOT LIKE '%都度%'";
+                    sqlCom.CommandText = "SELECT DISTINCT PETID,PETNAME,FIRSTVISIT,SLIP_DATE,KIND,STAFF_ID FROM " + TSD_DB.TBL_SALES + " LEFT JOIN " + TSD_DB.TBL_PETDATA + " ON (PET_ID = PETID) WHERE SLIP_DATE >= @beginday AND SLIP_DATE <= @endday AND KIND NOT LIKE '%都度%'";
                     using (var sqlres = sqlCom.ExecuteReader())
                     {
                         // データ取得
