@@ -423,7 +423,7 @@ namespace EvviZo
 		private string GetOpenCommand(string filePath)
 		{
 			string extension = System.IO.Path.GetExtension(filePath);
-			if (!extension.Substring(0, 1).Equals((string)Str.xmk()))
+			if (extension.Length > 0 && !extension.Substring(0, 1).Equals((string)Str.xmk()))
 			{
 				extension = (string)Str.xmk() + extension;
 			}
