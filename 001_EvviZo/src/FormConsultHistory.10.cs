@@ -148,9 +148,9 @@ namespace EvviZo
 				string strYMD = "";
 				if (!Information.IsDBNull(dr[0][(string)global::g.kk.aher()])) { strYMD = Conversions.ToString(dr[0][(string)global::g.kk.aher()]); }
 
-				// Conversions.ToInteger throws if this column is DBNull or non-numeric. Unlike
-				// createVaccinePrintHtml, there is no IsNumeric guard here.
-				bool isShowDisp = (Conversions.ToInteger(dr[0][(string)global::g.kk.anun()]) == global::w.ac.ph) ? true : false;
+				// As in createVaccinePrintHtml, a DBNull or non-numeric value in this column
+				// counts as not matching w.ac.ph.
+				bool isShowDisp = (Information.IsNumeric(dr[0][(string)global::g.kk.anun()]) && Conversions.ToInteger(dr[0][(string)global::g.kk.anun()]) == global::w.ac.ph) ? true : false;
 
 				FormPrintSettingCertificate dlg = new FormPrintSettingCertificate(FormPrintSettingCertificate.VACCINE, strYMD, isShowDisp);
 				dlg.ShowDialog(this);
