@@ -149,8 +149,8 @@ namespace EvviZo
 					scale = scale + axisMin;
 					axisMin = 0.0;
 				}
-				int lowWidth = (int)Math.Round((lower - axisMin) * msr / scale);
 				double axisMax = ((lower == 0.0) ? (upper + scale / 3.0) : (upper + halfSpan));
+				int lowWidth = (int)Math.Round((lower - axisMin) * msr / (axisMax - axisMin));
 				int highWidth = (int)Math.Round((axisMax - upper) * msr / (axisMax - axisMin));
 				var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				global::C1.C1Report.Field field = new global::C1.C1Report.Field();
@@ -479,8 +479,8 @@ namespace EvviZo
 					scale = scale + axisMin;
 					axisMin = 0.0;
 				}
-				int lowWidth = (int)Math.Round((lower - axisMin) * mst / scale);
 				double axisMax = ((lower == 0.0) ? (upper + scale / 3.0) : (upper + halfSpan));
+				int lowWidth = (int)Math.Round((lower - axisMin) * mst / (axisMax - axisMin));
 				int highWidth = (int)Math.Round((axisMax - upper) * mst / (axisMax - axisMin));
 				var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				global::C1.C1Report.Field field = new global::C1.C1Report.Field();
