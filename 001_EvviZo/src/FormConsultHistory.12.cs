@@ -368,7 +368,7 @@ namespace EvviZo
 					sqlCommand.Transaction = sqlConnection.BeginTransaction();
 					int num = Conversions.ToInteger(itemROW[global::g.kk.ahax()]);
 					int num2 = a(imgPath, sqlCommand);
-					sqlCommand.CommandText = global::g.kk.yxz() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.ypz() + Conversions.ToString(mta.w) + global::g.kk.amzw() + imgPath + global::g.kk.aapp();
+					sqlCommand.CommandText = global::g.kk.yxz() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.ypz() + Conversions.ToString(mta.w) + global::g.kk.amzw() + imgPath.Replace("'", "''") + global::g.kk.aapp();
 					bool flag = (Conversions.ToInteger(sqlCommand.ExecuteScalar()) > 0);
 					StringBuilder stringBuilder = new StringBuilder();
 					if (Operators.CompareString(iImageKit, global::g.kk.ynu(), false) == 0)
@@ -435,7 +435,7 @@ namespace EvviZo
 							num8 = 1;
 						}
 
-						stringBuilder.Append(global::g.kk.yyj() + global::w.ac.TBL_IMAGES + global::g.kk.anzh() + Conversions.ToString(num2) + global::g.kk.anzl() + imgPath + global::g.kk.anzm() + Conversions.ToString(num8) + global::g.kk.anhi() + Conversions.ToString(key_id) + global::g.kk.yqa());
+						stringBuilder.Append(global::g.kk.yyj() + global::w.ac.TBL_IMAGES + global::g.kk.anzh() + Conversions.ToString(num2) + global::g.kk.anzl() + imgPath.Replace("'", "''") + global::g.kk.anzm() + Conversions.ToString(num8) + global::g.kk.anhi() + Conversions.ToString(key_id) + global::g.kk.yqa());
 					}
 					if (_isReplace)
 					{
