@@ -39,7 +39,7 @@ namespace EvviZo
 				startTemp = 0d;
 			}
 			start = startTemp;
-			lowWidth = System.Convert.ToInt32(Math.Round((limit - start) * mst / span));
+			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((limit - start) * mst / span));
 			if (limit != 0d)
 			{
 				endTemp = baseValue + span / 4d;
@@ -82,7 +82,7 @@ namespace EvviZo
 
 						number = Conversions.ToDouble(text);
 						markSize = new global::System.Drawing.Size(100, 100);
-						markLeft = System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
+						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
 						if (markLeft <= left)
 						{
 							markLeft = System.Convert.ToInt32(Math.Round(left - markSize.Width / 2d));
