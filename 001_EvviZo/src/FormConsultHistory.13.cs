@@ -285,9 +285,9 @@ namespace EvviZo
 			}
 			if (consult.Rows.Count > 0 || consultMemo.Rows.Count > 0)
 			{
-				var drConsult = consult.Rows[0];
+				var drConsult = consult.Rows.Count > 0 ? consult.Rows[0] : null;
 				// 診察行動（通常/シニア/予防/薬/栄養）
-				string consultProcedures = Information.IsDBNull(drConsult[(string)kk.anwo()]) ? "" : Conversions.ToString(drConsult[(string)kk.anwo()]);
+				string consultProcedures = drConsult is null || Information.IsDBNull(drConsult[(string)kk.anwo()]) ? "" : Conversions.ToString(drConsult[(string)kk.anwo()]);
 				if (Operators.CompareString(consultProcedures, "", false) != 0 || consultMemo.Rows.Count > 0)
 				{
 					var consultProcedureList = new List<string>();
@@ -336,9 +336,9 @@ namespace EvviZo
 			// [4].
 			if (consult.Rows.Count > 0 || consultMemo.Rows.Count > 0)
 			{
-				var drConsult = consult.Rows[0];
+				var drConsult = consult.Rows.Count > 0 ? consult.Rows[0] : null;
 				// 診察行動（通常/シニア/予防/薬/栄養）
-				string consultProcedures = Information.IsDBNull(drConsult[(string)kk.anwo()]) ? "" : Conversions.ToString(drConsult[(string)kk.anwo()]);
+				string consultProcedures = drConsult is null || Information.IsDBNull(drConsult[(string)kk.anwo()]) ? "" : Conversions.ToString(drConsult[(string)kk.anwo()]);
 				if (Operators.CompareString(consultProcedures, "", false) != 0 || consultMemo.Rows.Count > 0)
 				{
 					var consultProcedureList = new List<string>();
