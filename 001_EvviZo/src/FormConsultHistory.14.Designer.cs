@@ -646,6 +646,11 @@ namespace EvviZo {
             {
                 System.Data.DataTable table = new System.Data.DataTable();
                 adapter.Fill(table);
+                if ((table.Rows.Count == 0))
+                {
+                    System.Windows.Forms.MessageBox.Show(global::g.kk.aohw(), global::g.kk.aohx(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
+                    return null;
+                }
                 System.Data.DataRow row = table.Rows[0];
                 report.Sections.PageHeader.Fields[global::g.kk.aoif()].Text = global::g.kk.aoih();
                 this.a(report, Conversions.ToString(row[global::g.kk.ahbi()]), settings);
