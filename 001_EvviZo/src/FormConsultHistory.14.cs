@@ -1033,13 +1033,13 @@ namespace EvviZo
 				// never passes through w.
 				this.wq(ref text, this.myy, nHospNo);
 				string value = "";
-				// COMMENT_ORAL_ALLE is converted without a null check. The specific-allergy
-				// comment stays empty when myl has no row.
-				string text3 = Conversions.ToString(array[0]["COMMENT_ORAL_ALLE"]);
+				// A null COMMENT_ORAL_ALLE or COMMENT_SPEC_ALLE gives an empty string. The
+				// specific-allergy comment stays empty when myl has no row.
+				string text3 = Information.IsDBNull(array[0]["COMMENT_ORAL_ALLE"]) ? "" : Conversions.ToString(array[0]["COMMENT_ORAL_ALLE"]);
 				DataRow[] array2 = this.myl.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array2.Length > 0)
 				{
-					value = Conversions.ToString(array2[0]["COMMENT_SPEC_ALLE"]);
+					value = Information.IsDBNull(array2[0]["COMMENT_SPEC_ALLE"]) ? "" : Conversions.ToString(array2[0]["COMMENT_SPEC_ALLE"]);
 				}
 				text = text.Replace("<VARCHAR_ORAL_ALLE_NOTES>", text3);
 				text = text.Replace("<VARCHAR_SPEC_ALLE_NOTES>", value);
