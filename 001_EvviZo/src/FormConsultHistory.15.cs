@@ -850,8 +850,6 @@ namespace EvviZo
                     DataRow dr = dr_arr[i1];
                     myo.ImportRow(dr);
                 }
-
-                myo.Load(sql_cmd.ExecuteReader());
             }
             catch (Exception ex)
             {
