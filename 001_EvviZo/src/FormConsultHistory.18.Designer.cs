@@ -540,7 +540,8 @@ namespace EvviZo
                     SqlCommand cm = cn.CreateCommand();
                     if (isAddNew(r1))
                     {
-                        cm.CommandText = insertSpecCommand(vital);
+                        cm.CommandText = insertSpecCommand(vital) + (string)g.kk.yyi();
+                        vital.history_id = Conversions.ToInteger(cm.ExecuteScalar());
                     }
                     else
                     {
