@@ -1294,12 +1294,12 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
         {
             get
             {
-                return this.PNL.Visible;
+                return this.errorLabel.Visible;
             }
 
             set
             {
-                this.PNL.Visible = value;
+                this.errorLabel.Visible = value;
             }
         }
 
