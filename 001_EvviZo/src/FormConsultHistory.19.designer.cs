@@ -100,13 +100,13 @@ namespace EvviZo
 				sb.Append((string)global::g.kk.amyr());
 				sb.Append((string)global::g.kk.amys());
 				sb.Append((string)global::g.kk.zfh());
-				sb.Append("'").Append("");
+				sb.Append("");
 				sb.Append(Ident);
                 sb.Append((string)global::g.kk.ypo() + Conversions.ToString(mta.w));
                 sb.Append((string)global::g.kk.ypo() + ((hosId != -1) ? Conversions.ToString(hosId) : ((string)global::g.kk.absg())));
 				sb.Append((string)global::g.kk.zfi() + now.ToString((string)global::g.kk.agir()) + (string)global::g.kk.ydw());
 				sb.Append((string)global::g.kk.zhq());
-				sb.Append((string)global::g.kk.zfi() + ds.attending + (string)global::g.kk.ydw());
+				sb.Append((string)global::g.kk.zfi() + (ds.attending ?? "").Replace("'", "''") + (string)global::g.kk.ydw());
 				sb.Append((string)global::g.kk.zhq());
 				sb.Append((string)global::g.kk.zhq());
 				sb.Append((string)global::g.kk.zhq());
