@@ -167,7 +167,7 @@ namespace EvviZo
                         frame.tpd.Visible = false;
                         frame.tpe.Visible = false;
                         Application.DoEvents();
-                        if (frame.tpd.IsDisposed)
+                        if (!frame.tpd.IsDisposed)
                         {
                             foreach (Control child in frame.tpd.Controls)
                             {
@@ -177,7 +177,7 @@ namespace EvviZo
                             frame.tpd.Dispose();
                         }
 
-                        if (frame.tpe.IsDisposed)
+                        if (!frame.tpe.IsDisposed)
                         {
                             foreach (Control child in frame.tpe.Controls)
                             {
