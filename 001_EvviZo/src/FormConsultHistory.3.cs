@@ -270,6 +270,7 @@ namespace EvviZo
 					ProjectData.SetProjectError(ex2);
 					MessageBox.Show(ex2.Message);
 					ProjectData.ClearProjectError();
+					return;
 				}
 				List<string> list = new List<string>(Strings.Split(items, (string)global::g.kk.ypl(), -1, CompareMethod.Binary));
 				List<string> list2 = new List<string>();
