@@ -19,7 +19,7 @@ namespace EvviZo
 
 		private static string fieldText(DataRow DR, string key)
 		{
-			return Information.IsDBNull(DR[key]) ? "" : Conversions.ToString(DR[key]);
+			return Information.IsDBNull(DR[key]) ? "" : EscapeLiteral(Conversions.ToString(DR[key]));
 		}
 
 		private string insertSqlOfExam(DataRow DR)
@@ -137,17 +137,17 @@ namespace EvviZo
 			sb.Append((string)g.kk.zfh());
 			sb.Append(idx);
 
-			sb.Append((string)g.kk.zfi() + ds.parasite_1 + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.parasite_2 + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.digest + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.ent_bact + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.notes + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.parasite_1) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.parasite_2) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.digest) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.ent_bact) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.notes) + (string)g.kk.ydw());
 			sb.Append((string)g.kk.ypo() + Convert.ToString(ds.is_abnormal ? 1 : 0));
 
-			sb.Append((string)g.kk.zfi() + ds.parasite_1_co + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.parasite_2_co + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.digest_co + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.ent_bact_co + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.parasite_1_co) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.parasite_2_co) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.digest_co) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.ent_bact_co) + (string)g.kk.ydw());
 			sb.Append((string)g.kk.zfi() + ds.ben_update + (string)g.kk.ydw());
 
 			sb.Append((string)g.kk.ytg());
@@ -170,18 +170,18 @@ namespace EvviZo
 		{
 			StringBuilder sb = new StringBuilder();
 			sb.Append((string)g.kk.yyj() + w.ac.TBL_BEN_EXAM + (string)g.kk.absj());
-			sb.Append((string)g.kk.apgs() + ds.parasite_1 + (string)g.kk.ydw());
-			sb.Append((string)g.kk.apgt() + ds.parasite_2 + (string)g.kk.ydw());
-			sb.Append((string)g.kk.apgu() + ds.digest + (string)g.kk.ydw());
-			sb.Append((string)g.kk.apgv() + ds.ent_bact + (string)g.kk.ydw());
-			sb.Append((string)g.kk.apgw() + ds.notes + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apgs() + EscapeLiteral(ds.parasite_1) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apgt() + EscapeLiteral(ds.parasite_2) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apgu() + EscapeLiteral(ds.digest) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apgv() + EscapeLiteral(ds.ent_bact) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apgw() + EscapeLiteral(ds.notes) + (string)g.kk.ydw());
 			sb.Append((string)g.kk.apgx() + Convert.ToString(ds.is_abnormal ? 1 : 0));
 			sb.Append((string)g.kk.apgy() + DateTime.Now.ToString((string)g.kk.zfl()) + (string)g.kk.ydw());
 
-			sb.Append((string)g.kk.apgz() + ds.parasite_1_co + (string)g.kk.ydw());
-			sb.Append((string)g.kk.apha() + ds.parasite_2_co + (string)g.kk.ydw());
-			sb.Append((string)g.kk.aphb() + ds.digest_co + (string)g.kk.ydw());
-			sb.Append((string)g.kk.aphc() + ds.ent_bact_co + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apgz() + EscapeLiteral(ds.parasite_1_co) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.apha() + EscapeLiteral(ds.parasite_2_co) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.aphb() + EscapeLiteral(ds.digest_co) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.aphc() + EscapeLiteral(ds.ent_bact_co) + (string)g.kk.ydw());
 			sb.Append((string)g.kk.anyg() + Conversions.ToString(ds.ben_kensa_id));
 
 			string ret = sb.ToString();
@@ -220,9 +220,9 @@ namespace EvviZo
 			sb.Append((string)g.kk.zfh());
 			sb.Append(iPetID);
 			sb.Append((string)g.kk.ypo() + Convert.ToString(ds.subject_idx));
-			sb.Append((string)g.kk.zfi() + ds.subject + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.comment + (string)g.kk.ydw());
-			sb.Append((string)g.kk.zfi() + ds.anamnesis + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.subject) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.comment) + (string)g.kk.ydw());
+			sb.Append((string)g.kk.zfi() + EscapeLiteral(ds.anamnesis) + (string)g.kk.ydw());
 			sb.Append((string)g.kk.ypo() + Convert.ToString(ds.is_op ? 1 : 0));
 			sb.Append((string)g.kk.ypo() + Convert.ToString(ds.is_anesthesia ? 1 : 0));
 			sb.Append((string)g.kk.zfi() + dt.ToString((string)g.kk.zfl()) + (string)g.kk.ydw());
