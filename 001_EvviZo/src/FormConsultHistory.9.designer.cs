@@ -369,7 +369,7 @@ namespace EvviZo
 				} else if (col == f.Cols["cat_min_upper"].Index || col == f.Cols["cat_min_lower"].Index) {
 					this.ApplyCriteriaStyle(f, e, 6);
 
-				} else if (col == f.Cols["zoo_max_max"].Index || col == f.Cols["zoo_max_lower"].Index) {
+				} else if (col == f.Cols["zoo_max_upper"].Index || col == f.Cols["zoo_max_lower"].Index) {
 					this.ApplyCriteriaStyle(f, e, 7);
 
 				}
@@ -406,11 +406,12 @@ namespace EvviZo
 			sqlcmd += "select ";
 			sqlcmd += "blood_exam_id as kensa_id";
 			sqlcmd += " from ";
-			sqlcmd += global::w.ac.TBL_BLOOD_EXAM;
+			sqlcmd += global::w.ac.TBL_BLOOD_EXAM + " B";
 			sqlcmd += ",";
-			sqlcmd += global::w.ac.TBL_CONSULT_HISTORY;
+			sqlcmd += global::w.ac.TBL_CONSULT_HISTORY + " A";
 			sqlcmd += " where ";
-			sqlcmd += "ben_id=" + Conversions.ToString(this.mta.w);
+			sqlcmd += "A.ben_id=" + Conversions.ToString(this.mta.w);
+			sqlcmd += " and A.ben_exam_id = B.ben_exam_id";
 			sqlcmd += " order by blood_exam_id desc";
 			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sqlcmd, global::w.ac.Q)) {
 				System.Data.DataTable data_table = new System.Data.DataTable();
