@@ -85,21 +85,19 @@ namespace EvviZo
                 nqt.L = (Information.IsDBNull(dbDataRow[(string)kk.adip()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adip()]));
                 nqt.B = (Information.IsDBNull(dbDataRow[(string)kk.advn()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advn()]));
                 nqt.U = (Information.IsDBNull(dbDataRow[(string)kk.adil()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adil()]));
-                // DBNull becomes an empty string, and converting an empty string to decimal
-                // throws, so a null in this column fails the load through the catch.
-                nqt.mk = Conversions.ToDecimal((Information.IsDBNull(dbDataRow[(string)kk.aduz()]) ? "" : dbDataRow[(string)kk.aduz()].ToString()));
-                nqt.ml = Conversions.ToDecimal((Information.IsDBNull(dbDataRow[(string)kk.adva()]) ? "" : dbDataRow[(string)kk.adva()].ToString()));
+                // DBNull in these decimal columns becomes zero instead of being converted.
+                nqt.mk = (Information.IsDBNull(dbDataRow[(string)kk.aduz()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.aduz()].ToString()));
+                nqt.ml = (Information.IsDBNull(dbDataRow[(string)kk.adva()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.adva()].ToString()));
                 nqt.s = (Information.IsDBNull(dbDataRow[(string)kk.advb()]) ? "" : dbDataRow[(string)kk.advb()].ToString());
                 nqt.d = (Information.IsDBNull(dbDataRow[(string)kk.advc()]) ? "" : dbDataRow[(string)kk.advc()].ToString());
                 nqt.y = (Information.IsDBNull(dbDataRow[(string)kk.advd()]) ? "" : dbDataRow[(string)kk.advd()].ToString());
                 nqt.mn = (Information.IsDBNull(dbDataRow[(string)kk.adve()]) ? "" : dbDataRow[(string)kk.adve()].ToString());
                 nqt.t = (Information.IsDBNull(dbDataRow[(string)kk.advf()]) ? "" : dbDataRow[(string)kk.advf()].ToString());
                 nqt.M = (Information.IsDBNull(dbDataRow[(string)kk.advg()]) ? "" : dbDataRow[(string)kk.advg()].ToString());
-                // An empty string cannot be converted to boolean either, so a null here also ends
-                // the load with a message and false.
-                nqt.mo = Conversions.ToBoolean((Information.IsDBNull(dbDataRow[(string)kk.advh()]) ? "" : dbDataRow[(string)kk.advh()].ToString()));
-                nqt.mp = Conversions.ToBoolean((Information.IsDBNull(dbDataRow[(string)kk.advi()]) ? "" : dbDataRow[(string)kk.advi()].ToString()));
-                nqt.mq = Conversions.ToDecimal((Information.IsDBNull(dbDataRow[(string)kk.advj()]) ? "" : dbDataRow[(string)kk.advj()].ToString()));
+                // DBNull in these boolean columns becomes false instead of being converted.
+                nqt.mo = (Information.IsDBNull(dbDataRow[(string)kk.advh()]) ? false : Conversions.ToBoolean(dbDataRow[(string)kk.advh()].ToString()));
+                nqt.mp = (Information.IsDBNull(dbDataRow[(string)kk.advi()]) ? false : Conversions.ToBoolean(dbDataRow[(string)kk.advi()].ToString()));
+                nqt.mq = (Information.IsDBNull(dbDataRow[(string)kk.advj()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.advj()].ToString()));
                 // If any conversion above throws, the fields already assigned keep their new
                 // values while the rest keep the previous customer's, and false is returned.
                 nqt.E = (Information.IsDBNull(dbDataRow[(string)kk.aatn()]) ? "" : dbDataRow[(string)kk.aatn()].ToString());
