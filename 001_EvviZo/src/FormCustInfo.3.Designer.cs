@@ -144,7 +144,7 @@ namespace EvviZo
                 }
             }
 
-            if (removeImages)
+            if (removeImages && result)
             {
                 foreach (w.x pet in pets)
                 {
