@@ -26,7 +26,7 @@ namespace EvviZo
             txt78.Append(g.kk.yyj() + ac.TBL_SALES);
             txt78.Append(g.kk.alsd() + Conversions.ToString(Conversions.ToDecimal(row[(string)g.kk.aefm()])));
             txt78.Append(g.kk.alse() + Conversions.ToString(Conversions.ToDecimal(row[(string)g.kk.aefn()])));
-            txt78.Append(g.kk.alsf() + Conversions.ToString(row[(string)g.kk.aefp()]) + g.kk.ydw());
+            txt78.Append(g.kk.alsf() + Conversions.ToString(row[(string)g.kk.aefp()]).Replace("'", "''") + g.kk.ydw());
             txt78.Append(g.kk.afcj() + DateAndTime.Now.ToString((string)g.kk.zfl()) + g.kk.ydw());
             txt78.Append(g.kk.zia() + Conversions.ToString(Conversions.ToInteger(row[(string)g.kk.zhz()])));
             txt78.Append(g.kk.yqa());
@@ -195,7 +195,7 @@ namespace EvviZo
 
                     if (result == true)
                     {
-                        cmd.CommandText = g.kk.yxz() + ac.TBL_CUSTDATA + g.kk.alrj() + key + g.kk.alri();
+                        cmd.CommandText = g.kk.yxz() + ac.TBL_CUSTDATA + g.kk.alrj() + key.Replace("'", "''") + g.kk.alri();
                         result = Conversions.ToInteger(cmd.ExecuteScalar()) > 0;
                     }
                 }
@@ -231,7 +231,7 @@ namespace EvviZo
 
                     if (result == true)
                     {
-                        cmd.CommandText = g.kk.yxz() + ac.TBL_CUSTDATA + g.kk.alrh() + key + g.kk.alri();
+                        cmd.CommandText = g.kk.yxz() + ac.TBL_CUSTDATA + g.kk.alrh() + key.Replace("'", "''") + g.kk.alri();
                         result = Conversions.ToInteger(cmd.ExecuteScalar()) > 0;
                     }
                 }
@@ -266,7 +266,7 @@ namespace EvviZo
 
 
 
-                commandText = g.kk.alrc() + ac.TBL_CUSTDATA + g.kk.alrf() + key + g.kk.alrg();
+                commandText = g.kk.alrc() + ac.TBL_CUSTDATA + g.kk.alrf() + key.Replace("'", "''") + g.kk.alrg();
 
                 var adp = new System.Data.SqlClient.SqlDataAdapter(commandText, ac.Q);
                 var table = new DataTable();
@@ -301,7 +301,7 @@ namespace EvviZo
             else
             {
 
-                commandText = g.kk.alrc() + ac.TBL_CUSTDATA + g.kk.alrd() + key + g.kk.alre();
+                commandText = g.kk.alrc() + ac.TBL_CUSTDATA + g.kk.alrd() + key.Replace("'", "''") + g.kk.alre();
 
 
                 var adp = new System.Data.SqlClient.SqlDataAdapter(commandText, ac.Q);
