@@ -900,6 +900,7 @@ namespace EvviZo
             {
                 ProjectData.SetProjectError(ex_a);
                 Exception ex = ex_a;
+                System.Windows.Forms.MessageBox.Show(global::g.kk.alvg() + ex.Message, (string)global::g.kk.alvh(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 ProjectData.ClearProjectError();
             }
 
