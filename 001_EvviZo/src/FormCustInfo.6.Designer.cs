@@ -361,8 +361,8 @@ namespace EvviZo
                 if (reserves.Rows.Count > 0)
                 {
                     date = Conversions.ToString(reserves.Rows[0][(string)global::g.kk.zqn()]);
-                    time = Conversions.ToString(reserves.Rows[0][(string)global::g.kk.zqi()]);
-                    note = Conversions.ToString(reserves.Rows[0][(string)global::g.kk.abby()]);
+                    time = Information.IsDBNull(reserves.Rows[0][(string)global::g.kk.zqi()]) ? "" : Conversions.ToString(reserves.Rows[0][(string)global::g.kk.zqi()]);
+                    note = Information.IsDBNull(reserves.Rows[0][(string)global::g.kk.abby()]) ? "" : Conversions.ToString(reserves.Rows[0][(string)global::g.kk.abby()]);
                     parts = new string[] { date, (string)global::g.kk.ypl(), time, (string)global::g.kk.ypl(), note };
                     nextReserve = string.Concat(parts);
                 }
