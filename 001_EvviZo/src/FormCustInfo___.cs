@@ -471,9 +471,9 @@ namespace EvviZo
             P_SALES.Append("," + (blnDELETE ? "1" : "0"));
             P_SALES.Append(",'" + EscapeSql(REFERENCE_NUMBER) + "'");
             P_SALES.Append(",'" + EscapeSql(strDK1) + "'");
-            P_SALES.Append("," + strJISO);
+            P_SALES.Append(strJISO == null ? ",NULL" : "," + strJISO);
             P_SALES.Append(",'" + EscapeSql(SEBI) + "'");
-            P_SALES.Append("," + SOUZAI_KIGO);
+            P_SALES.Append(SOUZAI_KIGO == null ? ",NULL" : ",'" + EscapeSql(SOUZAI_KIGO) + "'");
             P_SALES.Append(",'" + EscapeSql(DATE_DAYOFWEEK) + "'");
             P_SALES.Append(")");
             return P_SALES.ToString();
