@@ -426,7 +426,13 @@ namespace EvviZo
             // If the last byte kept would be the first half of a two-byte character, one byte
             // fewer is kept so no half character is decoded. Example: a limit of 5 over three
             // two-byte characters keeps 4 bytes, two characters.
-            if (IsLeadByte(bytes[byteLength - 1]))
+            int pos = 0;
+            while (pos < byteLength - 1)
+            {
+                pos += IsLeadByte(bytes[pos]) ? 2 : 1;
+            }
+
+            if (pos == byteLength - 1 && IsLeadByte(bytes[pos]))
             {
                 byteLength = byteLength - 1;
             }
@@ -604,7 +610,15 @@ namespace EvviZo
                     string[] values;
                     if (quoted)
                     {
-                        strLine = strLine.Trim('"');
+                        if (strLine.StartsWith("\""))
+                        {
+                            strLine = strLine.Substring(1);
+                        }
+
+                        if (strLine.EndsWith("\""))
+                        {
+                            strLine = strLine.Substring(0, strLine.Length - 1);
+                        }
                         values = Strings.Split(strLine, (string)global::g.kk.ahys(), -1, CompareMethod.Binary);
                     }
                     else
