@@ -2463,6 +2463,11 @@ namespace EvviZo
 						// not handled.
 						return;
 				}
+				if (!Information.IsDate(birth))
+				{
+					lbl.Text = "";
+					return;
+				}
 				string[] age = global::w.e.GetAgeAndMonth(Conversions.ToDate(birth));
 				// When the first element of the age pair equals the compared value, only the month
 				// part is shown. Otherwise both elements are joined.
