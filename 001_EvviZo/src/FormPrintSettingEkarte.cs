@@ -84,11 +84,11 @@ namespace EvviZo
                         // フォント最大値と印刷可能エリアが重なる分の右寄せする為の左余白
                         double right_setleft = (pa_mm.Width - a4w_font) / 2d;
                         // If the content is wider than the printable area, centring would give a
-                        // negative offset. The offset then falls back to the printable area's own
-                        // left edge in millimetres.
+                        // negative offset. The offset then falls back to zero, which places the
+                        // content at the printable area's own left edge.
                         if (right_setleft < 0d)
                         {
-                            right_setleft = pa.X * 0.254d;
+                            right_setleft = 0d;
                         }
                         // 印刷範囲左上の位置（mm）、左寄せしたい位置に文字を置く
                         double pointX_mm = pa_mm.X + right_setleft;
