@@ -1422,10 +1422,9 @@ namespace EvviZo
 							petCodes.Add(Conversions.ToString(dataRow[(string)global::g.kk.yhm()]));
 						}
 					}
-					// Booking rows are checked first and unconditionally. Each pet that has a
-					// booking overwrites the previous pet's, so the last pet in the list wins
-					// here, not the earliest date. Only the later vaccine, filaria and other
-					// checks compare dates.
+					// Booking rows are checked first. A later pet's booking replaces the held
+					// one only when its date is strictly earlier, as with the later vaccine,
+					// filaria and other checks.
 					foreach (string petCode in petCodes)
 					{
 						using (DataTable reserveTable = new DataTable())
@@ -1439,7 +1438,7 @@ namespace EvviZo
 							reserveTable.Load(sqlCommand.ExecuteReader());
 							// Only the first row is taken, so the query's own ordering decides
 							// which booking counts.
-							if (reserveTable.Rows.Count > 0)
+							if (reserveTable.Rows.Count > 0 && (Operators.CompareString(nextDate, "", false) == 0 || (Information.IsDate(reserveTable.Rows[0][(string)global::g.kk.zqn()]) && DateAndTime.DateDiff(DateInterval.Day, Conversions.ToDate(nextDate), Conversions.ToDate(reserveTable.Rows[0][(string)global::g.kk.zqn()]), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) < 0L)))
 							{
 								nextDate = Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.zqn()]);
 								nextTime = Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.zqi()]);
