@@ -96,6 +96,11 @@ namespace EvviZo
         private bool pP3R_DeleteReservedata(int pReserveID, string cmd_ptname)
         {
             bool Result = false;
+
+            // 誰が登録した予約かを調べる
+            pP3R_DeleteTODO_WhoWhat(pReserveID.ToString());
+            pP3R_DeleteTODO_BetweenDate(cmd_ptname);
+
             SqlConnection Con = new SqlConnection(global::w.ac.Q);
             string sqlStr;
             SqlCommand Command;
@@ -125,10 +130,6 @@ namespace EvviZo
             }
 
             CT4IC_ReserveListReload();
-
-            // 誰が登録した予約かを調べる
-            pP3R_DeleteTODO_WhoWhat(cmd_ptname);
-            pP3R_DeleteTODO_BetweenDate(cmd_ptname);
 
             return Result;
         }
