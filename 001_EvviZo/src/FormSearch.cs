@@ -1484,7 +1484,9 @@ namespace EvviZo
 			}
 			else if (Information.IsNumeric(targetStr))
 			{
-				int destYear5 = Conversions.ToInteger(targetStr);
+				// A number beyond the year range is not converted to int, so a long run of digits
+				// cannot overflow.
+				int destYear5 = Math.Abs(Conversions.ToDouble(targetStr)) < 9999 ? Conversions.ToInteger(targetStr) : 0;
 				if (destYear5 > 0 & destYear5 < 9999)
 				{
 					tbx.Text = string.Format((string)global::g.kk.abnd(), destYear5);
