@@ -102,8 +102,6 @@ namespace EvviZo {
         /// <param name="sender">元オブジェクト</param>
         /// <param name="e">イベント</param>
         private void flexZeroOwnerDraw_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e) {
-            e.DrawCell();
-
             C1.Win.C1FlexGrid.C1FlexGrid flexGrid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
 
             // ヘッダー行は対象外
@@ -118,7 +116,10 @@ namespace EvviZo {
                     e.Style = flexGrid.Styles[rag];
                 }
             }
-            else if (Operators.CompareString(cname, (string)global::g.kk.afbm(), false) == 0) {
+
+            e.DrawCell();
+
+            if (Operators.CompareString(cname, (string)global::g.kk.afbm(), false) == 0) {
                 if (Conversions.ToBoolean(flexGrid[e.Row, flexGrid.Cols.IndexOf((string)global::g.kk.afbn())])) {
                     OWND_RectRound_Invalid_Date(e);
                 }
