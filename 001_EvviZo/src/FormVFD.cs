@@ -480,6 +480,9 @@ namespace w
 
         private int maxImgLength;
 
+        [DllImport("gdi32.dll")]
+        private static extern bool DeleteObject(IntPtr hObject);
+
         /// <summary>
         /// Returns null when the shell yields no bitmap or any step throws. The thumbnail size is a
         /// request only; ASPECT lets the shell keep the image proportions.
@@ -530,8 +533,8 @@ namespace w
                 if (!phBmpThumbnail.Equals(IntPtr.Zero))
                 {
                     // The GDI+ image is cloned so the returned Image does not depend on the
-                    // HBITMAP. The shell bitmap handle itself is not deleted here; only the local
-                    // variable is zeroed.
+                    // HBITMAP. The shell bitmap handle is then deleted and the local variable is
+                    // zeroed.
                     Image image2 = Image.FromHbitmap(phBmpThumbnail);
                     try
                     {
@@ -545,6 +548,7 @@ namespace w
                             ((IDisposable)image2).Dispose();
                         }
                     }
+                    DeleteObject(phBmpThumbnail);
                     phBmpThumbnail = (IntPtr)0;
                 }
                 else
