@@ -419,6 +419,7 @@ namespace EvviZo
                     if (string.Compare(storedRange, termRange, false) != 0)
                     {
                         e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termRange + kk.zae() + displayCount + kk.achw());
+                        storedParts = new string[] { termRange, displayCount, kk.ylh() };
                     }
 
                     canDisplay = DateAndTime.DateDiff(DateInterval.Day, Conversions.ToDate(startDate), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) >= 0;
