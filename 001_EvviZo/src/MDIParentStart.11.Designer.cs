@@ -18,6 +18,11 @@ namespace EvviZo
 			return buyoRet;
 		}
 
+		private static bool IsScalarEmpty(object value)
+		{
+			return value == null || Information.IsDBNull(value);
+		}
+
 		private void hD()
 		{
 			try
@@ -33,7 +38,7 @@ namespace EvviZo
 						" from " + w.ac.wK +
 						" where TantoName = '" + strData + "' and ShiyoKbn = 0";
 
-					if (!(Information.IsDBNull(cmd.ExecuteScalar())))
+					if (!(IsScalarEmpty(cmd.ExecuteScalar())))
 					{
 						//有効のデータベースが既に存在する場合
 						return;
@@ -42,7 +47,7 @@ namespace EvviZo
 					cmd.Transaction = conCia.BeginTransaction();
 
 					//削除されたデータベースの復活(昔使用していたデータベース)
-					if (Information.IsDBNull(cmd.ExecuteScalar()))
+					if (IsScalarEmpty(cmd.ExecuteScalar()))
 					{
 						cmd.CommandText = "update " + w.ac.wK +
 							" set ShiyoKbn = 0 " +
@@ -54,7 +59,7 @@ namespace EvviZo
 						" from " + w.ac.w0 +
 						" where TantoName = '" + strData + "' and ShiyoKbn = 0";
 
-					if (Information.IsDBNull(cmd.ExecuteScalar()))
+					if (IsScalarEmpty(cmd.ExecuteScalar()))
 					{
 						cmd.CommandText = "update " + w.ac.w0 +
 							" set ShiyoKbn = 0 " +
@@ -161,7 +166,7 @@ namespace EvviZo
 				//テーブル追加用の番号の生成
 				int intNoBM = 1;
 
-				cmdBM.CommandText = "select max(ADD_No)" +
+				cmdBM.CommandText = "select isnull(max(ADD_No), 0) as MaxInNO" +
 					" from " + w.ac.wK;
 				using (SqlDataReader dtrMyReader = cmdBM.ExecuteReader())
 				{
@@ -312,14 +317,14 @@ namespace EvviZo
 						" from " + w.ac.wK +
 						" where TantoName = '" + strData + "' and ShiyoKbn = 0";
 
-					if (!(Information.IsDBNull(cmdBM.ExecuteScalar())))
+					if (!(IsScalarEmpty(cmdBM.ExecuteScalar())))
 					{
 						//有効のデータベースが既に存在する場合
 						return;
 					}
 
 					//削除されたデータベースの復活(昔使用していたデータベース)
-					if (Information.IsDBNull(cmdBM.ExecuteScalar()))
+					if (IsScalarEmpty(cmdBM.ExecuteScalar()))
 					{
 						cmdBM.CommandText = "update " + w.ac.wK +
 							" set ShiyoKbn = 0 " +
@@ -331,7 +336,7 @@ namespace EvviZo
 						" from " + w.ac.w0 +
 						" where TantoName = '" + strData + "' and ShiyoKbn = 0";
 
-					if (Information.IsDBNull(cmdBM.ExecuteScalar()))
+					if (IsScalarEmpty(cmdBM.ExecuteScalar()))
 					{
 						cmdBM.CommandText = "update " + w.ac.w0 +
 							" set ShiyoKbn = 0 " +
