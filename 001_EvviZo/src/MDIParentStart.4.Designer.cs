@@ -300,7 +300,7 @@ namespace EvviZo {
                     try
                     {
                         con.Open();
-                        DA = Conversions.ToString(ocmd.ExecuteScalar()).Replace("/", "");
+                        DA = Conversions.ToString(ocmd.ExecuteScalar());
                         if(!Information.IsDate(DA))
                             return;
                     }
@@ -319,7 +319,7 @@ namespace EvviZo {
 				string zIni = System.IO.Path.GetFullPath(System.IO.Path.GetDirectoryName(zIniFile.DirectoryName) + "\\ETC\\dalvonix7.INI");
 				if (global::System.IO.File.Exists(zIni))
                 {
-					MDBDT = Api.GetPrivateProfileString("CACHE", "CLDT1", zIni).Replace("/", "");
+					MDBDT = Api.GetPrivateProfileString("CACHE", "CLDT1", zIni);
 				}
 				else
                 {
