@@ -32,9 +32,10 @@ namespace EvviZo
                 sqlCommand.CommandText = "BEGIN TRANSACTION " + PCK7SYS1.ac.d + " ";
                 sqlCommand.ExecuteNonQuery();
                 sqlCommand.CommandText = "SELECT TENPO_CD FROM TBL_SALES WHERE TENPO_CD = " + as2 + " ";
-                // ExecuteScalar gives null, not DBNull, when no row matches, and IsDBNull(null) is
-                // false, so a missing row still sets var2 to true.
-                if (Information.IsDBNull(sqlCommand.ExecuteScalar()))
+                // ExecuteScalar gives null, not DBNull, when no row matches, so both null and
+                // DBNull set var2 to false.
+                object tenpoValue = sqlCommand.ExecuteScalar();
+                if (tenpoValue == null || Information.IsDBNull(tenpoValue))
                 {
                     var2 = false;
                 }
@@ -569,10 +570,11 @@ namespace EvviZo
                                     int InspCD = Conversions.ToInteger(dataRow2["INSPECTION_CD"]);
                                     stringBuilder.Append("UPDATE " + PCK7SYS1.ac.MST_BLOOD_EXAM_FORMAT + "");
                                     stringBuilder.Append(" SET ORDER_NO = " + Conversions.ToString(index) + "");
-                                    // Only INSPECTION_CD is filtered on, so a code shared by
-                                    // several rows makes the last statement for it decide that
-                                    // value.
+                                    // INSPECTION_CD and the branch code are both filtered on, so
+                                    // each statement touches only that branch's row.
                                     stringBuilder.Append(" WHERE INSPECTION_CD = " + Conversions.ToString(InspCD));
+                                    stringBuilder.Append(" AND EIGYOSHO_CODE = @EIGYOSHO_CODE" + Conversions.ToString(index));
+                                    command.Parameters.AddWithValue("@EIGYOSHO_CODE" + Conversions.ToString(index), dataRow2["EIGYOSHO_CODE"]);
                                     stringBuilder.Append(" ");
                                     index = checked(index + 1);
                                 }
