@@ -165,8 +165,9 @@ namespace EvviZo
                         sqlCmd.ExecuteNonQuery();
                         sqlCmd.CommandText = "SELECT * FROM sysobjects WHERE name='" + strTable + "' ";
                         // ExecuteScalar gives null, not DBNull, when sysobjects has no matching
-                        // row, so this branch sets blnExistTable for a missing table as well.
-                        if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(sqlCmd.ExecuteScalar())))
+                        // row, so both are treated as a missing table.
+                        object objExist = RuntimeHelpers.GetObjectValue(sqlCmd.ExecuteScalar());
+                        if (objExist != null && !Information.IsDBNull(objExist))
                             blnExistTable = true;
                         else
                             blnExistTable = false;
