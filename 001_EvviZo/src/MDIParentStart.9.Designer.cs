@@ -350,6 +350,7 @@ namespace EvviZo
                 int attempt = 0;
                 do
                 {
+                    firstFile.Refresh();
                     if (firstFile.Exists)
                     {
                         try
