@@ -238,6 +238,10 @@ namespace EvviZo
             {
                 int start = checked(str_s1.IndexOf(str_s2) + str_s2.Length);
                 int end = str_s1.IndexOf((string)ResourceStrings.abtq(), start);
+                if (end < 0)
+                {
+                    return result;
+                }
                 string text = str_s1.Substring(start, checked(end - start)).Trim();
                 if (!IsBlankText(text))
                 {
