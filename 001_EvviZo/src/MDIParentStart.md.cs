@@ -591,60 +591,15 @@ namespace EvviZo
                     }
                     catch (Exception ex)
                     {
-                        // The rollback is swallowed and execution carries on to the marker write,
-                        // so a failed first pass is still recorded as done.
+                        // The rollback is swallowed and the method returns before the marker write,
+                        // so a failed first pass is tried again on the next start.
                         cm.Transaction.Rollback();
                         ProjectData.ClearProjectError();
+                        return;
                     }
                     finally
                     {
                         cn.Close();
-                    }
-                }
-
-                // The marker is written between the two passes, so it does not depend on whether
-                // the second pass succeeds.
-                if (!result1)
-                {
-                    using (var cn = new SqlConnection(w.ac.Q))
-                    {
-                        try
-                        {
-                            var cm = cn.CreateCommand();
-                            cn.Open();
-                            cm.CommandText = (string)g.kk.abqg() + w.ac.w9 + (string)g.kk.abqh() + stockbp + (string)g.kk.acbe();
-                            cm.ExecuteNonQuery();
-                        }
-                        catch (Exception ex)
-                        {
-                            ProjectData.ClearProjectError();
-                        }
-                        finally
-                        {
-                            cn.Close();
-                        }
-                    }
-                }
-
-                else if (!result2)
-                {
-                    using (var cn = new SqlConnection(w.ac.Q))
-                    {
-                        try
-                        {
-                            var cm = cn.CreateCommand();
-                            cn.Open();
-                            cm.CommandText = (string)g.kk.yyj() + w.ac.w9 + (string)g.kk.absj() + stockbp + (string)g.kk.acbf();
-                            cm.ExecuteNonQuery();
-                        }
-                        catch (Exception ex)
-                        {
-                            ProjectData.ClearProjectError();
-                        }
-                        finally
-                        {
-                            cn.Close();
-                        }
                     }
                 }
 
@@ -706,14 +661,61 @@ namespace EvviZo
                     catch (Exception ex)
                     {
                         // A failure here rolls back every hospital code written in this pass.
-                        // Because the marker is already set, the pass is not attempted again on
+                        // Returning skips the marker write, so the repair is attempted again on
                         // the next start.
                         cm.Transaction.Rollback();
                         ProjectData.ClearProjectError();
+                        return;
                     }
                     finally
                     {
                         cn.Close();
+                    }
+                }
+
+                // The marker is written after both passes, so it is recorded only when neither
+                // pass fails.
+                if (!result1)
+                {
+                    using (var cn = new SqlConnection(w.ac.Q))
+                    {
+                        try
+                        {
+                            var cm = cn.CreateCommand();
+                            cn.Open();
+                            cm.CommandText = (string)g.kk.abqg() + w.ac.w9 + (string)g.kk.abqh() + stockbp + (string)g.kk.acbe();
+                            cm.ExecuteNonQuery();
+                        }
+                        catch (Exception ex)
+                        {
+                            ProjectData.ClearProjectError();
+                        }
+                        finally
+                        {
+                            cn.Close();
+                        }
+                    }
+                }
+
+                else if (!result2)
+                {
+                    using (var cn = new SqlConnection(w.ac.Q))
+                    {
+                        try
+                        {
+                            var cm = cn.CreateCommand();
+                            cn.Open();
+                            cm.CommandText = (string)g.kk.yyj() + w.ac.w9 + (string)g.kk.absj() + stockbp + (string)g.kk.acbf();
+                            cm.ExecuteNonQuery();
+                        }
+                        catch (Exception ex)
+                        {
+                            ProjectData.ClearProjectError();
+                        }
+                        finally
+                        {
+                            cn.Close();
+                        }
                     }
                 }
             }
