@@ -516,7 +516,7 @@ namespace EvviZo {
                                 {
                                     // A DBNull MEDICINE_CODE converts to an empty string, which is
                                     // then written as ''.
-                                    string code = Conversions.ToString(abc[0]["MEDICINE_CODE"]);
+                                    string code = Information.IsDBNull(abc[0]["MEDICINE_CODE"]) ? "" : Conversions.ToString(abc[0]["MEDICINE_CODE"]);
                                     sb_u.Append("   UPDATE " + global::w.ac.TBL_SALES + "" + "  SET MEDICINE_CODE='" + EscapeSqlText(code) + "'" + " WHERE ID_NO=" + Conversions.ToString(idNo) + Constants.vbLf);
                                 }
                             }
