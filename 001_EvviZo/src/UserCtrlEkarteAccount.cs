@@ -2997,6 +2997,10 @@ namespace EvviZo
             {
                 flexGrid.ImeMode = ImeMode.Off;
                 string discountText = Conversions.ToString(flexGrid[e.Row, e.Col]);
+                if (string.IsNullOrEmpty(discountText))
+                {
+                    return;
+                }
                 // A percent discount is edited without its minus sign. An amount discount is shown
                 // negated while edited, so a stored -300 appears as 300.
                 if (discountText.Contains("%"))
