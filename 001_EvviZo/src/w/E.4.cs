@@ -283,7 +283,7 @@ namespace w
 				ProjectData.ClearProjectError();
 				return result;
 			}
-			result = false;
+			result = true;
 			return result;
 		}
 
