@@ -415,6 +415,7 @@ namespace w
 				}
 			} catch (Exception ex) {
 				return_data = "";
+				throw;
 			}
 
 			if (return_data == "") {
@@ -455,6 +456,7 @@ namespace w
 					cmd.ExecuteNonQuery();
 				}
 			} catch (Exception ex) {
+				throw;
 			}
 
 		}
