@@ -493,7 +493,7 @@ namespace w
 					string narrowLast = "";
 					// Locale 1041 is Japanese. The conversion makes half-width katakana before q
 					// post-processes the result.
-					narrowLast = Strings.StrConv(lastName, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
+					narrowLast = Strings.StrConv(lastNameKana, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
 					narrowLast = q(narrowLast);
 					string narrowFirst = "";
 					narrowFirst = Strings.StrConv(firstNameKana, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
