@@ -258,7 +258,7 @@ namespace w
 				e.DrawCell();
 				string sMsg = "行：" + Conversions.ToString(e.Row);
 				string sMsg2 = "列：" + flex.Cols[e.Col].Name;
-				string sMsg3 = "値：" + flex[e.Row, e.Col].ToString();
+				string sMsg3 = "値：" + Conversions.ToString(flex[e.Row, e.Col]);
 				string sDebugMsg = sMsg + "," + sMsg2 + "," + sMsg3 + "," + exp.Message + "," + exp.StackTrace + ",";
 				S(sDebugMsg);
 
@@ -459,7 +459,7 @@ namespace w
 			//2判断の注意事項に数値以外の文字列がある場合は、エラーとする
 			else if (col == flex.Cols.IndexOf("判断の注意事項"))
 			{
-				string val = flex[e.Row, e.Col].ToString();
+				string val = flex[e.Row, e.Col].ToString().Replace("%", "％");
 				if (val.EndsWith("％")) {
 					int subjectVal;
 					bool isvalidNum = int.TryParse(val.Replace("％", ""), out subjectVal);
