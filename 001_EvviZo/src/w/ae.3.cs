@@ -176,7 +176,7 @@ namespace w
                 {
                     EvviZo.DialogDefault dialog = new EvviZo.DialogDefault(errorMessage, (string)Res.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     dialog.ShowDialog(this);
-                    textBox.Text = hyn;
+                    textBox.Text = hyo;
                     textBox.Focus();
                 }
             }
@@ -242,7 +242,7 @@ namespace w
                 {
                     EvviZo.DialogDefault dialog = new EvviZo.DialogDefault(errorMessage, (string)Res.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     dialog.ShowDialog(this);
-                    textBox.Text = hyn;
+                    textBox.Text = hyo;
                     textBox.Focus();
                 }
             }
