@@ -239,7 +239,7 @@ namespace w
 				{
 					SQLcnn.Open();
 
-					SqlCommand SQLcmd = new SqlCommand("SELECT * FROM " + ac.MST_RYOKIN + " ORDER BY区分, プラン", SQLcnn);
+					SqlCommand SQLcmd = new SqlCommand("SELECT * FROM " + ac.MST_RYOKIN + " ORDER BY 区分, プラン", SQLcnn);
 					hxi.Load(SQLcmd.ExecuteReader());
 				}
 
@@ -260,7 +260,7 @@ namespace w
 				{
 					SQLcnn.Open();
 
-					SqlCommand SQLcmd = new SqlCommand("SELECT * FROM " + ac.MST_RYOKIN_CATEGORY+" ORDER BY区分", SQLcnn);
+					SqlCommand SQLcmd = new SqlCommand("SELECT * FROM " + ac.MST_RYOKIN_CATEGORY+" ORDER BY 区分", SQLcnn);
 					hxj.Load(SQLcmd.ExecuteReader());
 				}
 			}
@@ -350,7 +350,7 @@ namespace w
 					cn.Open();
 
 					var cmd = cn.CreateCommand();
-					cmd.CommandText = ("SELECT COUNT(*) FROM " + ac.MST_RYOKIN_CATEGORY+" WHERE 区分=" + Convert.ToString(num)+" ORDER BY区分");
+					cmd.CommandText = ("SELECT COUNT(*) FROM " + ac.MST_RYOKIN_CATEGORY+" WHERE 区分=" + Convert.ToString(num));
 					blnRet = Convert.ToBoolean(cmd.ExecuteScalar());
 				}
 
@@ -373,7 +373,7 @@ namespace w
 				}
 				else
 				{
-					syubetu_2 = (Convert.ToInt32((Convert.ToString(num) + 00)));
+					syubetu_2 = (Convert.ToInt32((Convert.ToString(num) + "99")));
 				}
 
 				if (brench < 9)
@@ -537,7 +537,7 @@ namespace w
 			
 				if (dr.Length != 0)
 				{
-					str = ((string)Convert.ToString(dr[0]["行れ"]));
+					str = ((string)Convert.ToString(dr[0]["項目名称"]));
 				}
 			}
 			catch (Exception ex)
@@ -548,8 +548,9 @@ namespace w
 
 		private string GetBranchNameFromCode(string CD)
 		{
+			int keisho = Convert.ToInt32(CD.Substring(0, 1));
 			int shours=Convert.ToInt32(CD.Substring(1, 1));
-			string s = Convert.ToString(hxj.Select("行れ" + "=" + Convert.ToString(shours))[0]["項目名称"]);
+			string s = Convert.ToString(hxj.Select("区分" + "=" + Convert.ToString(keisho) + " AND " + "行れ" + "=" + Convert.ToString(shours))[0]["項目名称"]);
 			return s;
 		}
     }
