@@ -63,7 +63,10 @@ namespace w
                                 StreamReader streamReader = new StreamReader(text3, Encoding.GetEncoding("EUC-KR"));
                                 try
                                 {
-                                    list2.Add(streamReader.ReadLine());
+                                    while (!streamReader.EndOfStream)
+                                    {
+                                        list2.Add(streamReader.ReadLine());
+                                    }
                                 }
                                 finally
                                 {
