@@ -427,11 +427,11 @@ namespace w
                 Graphics gra = Graphics.FromImage(bmp);
 
                 f.Focus();
-                // The key sequence sent here makes the system place a bitmap on the clipboard. The
-                // loop keeps resending it and waits with no time limit until a bitmap appears.
+                // The key sequence sent here makes the system place a bitmap on the clipboard. It is
+                // resent once if no bitmap has appeared yet.
                 SendKeys.SendWait((string)kk.abot());
                 Application.DoEvents();
-                while (!Clipboard.GetDataObject().GetDataPresent(DataFormats.Bitmap))
+                if (!Clipboard.GetDataObject().GetDataPresent(DataFormats.Bitmap))
                 {
                     SendKeys.SendWait((string)kk.abot());
                     Thread.Sleep(10);
