@@ -121,11 +121,10 @@ namespace w
 			if (Operators.CompareString(subKey, "", false) != 0)
 			{
 				keyPath = ac.REG_PATH + Conversions.ToString(global::g.kk.abej()) + subKey;
-				// Registry.GetValue returns null only when the key itself is missing. If the key
-				// exists but valueName does not, it returns the "" default given here. In that
-				// case the shared fallback below is skipped and defaultValue is returned straight
-				// away.
-				value = RuntimeHelpers.GetObjectValue(Microsoft.Win32.Registry.GetValue(keyPath, valueName, ""));
+				// Registry.GetValue returns null when the key itself is missing. If the key
+				// exists but valueName does not, it returns the null default given here. In that
+				// case the shared fallback below is tried.
+				value = RuntimeHelpers.GetObjectValue(Microsoft.Win32.Registry.GetValue(keyPath, valueName, null));
 			}
 			else
 			{
@@ -202,7 +201,7 @@ namespace w
 
 				string defaultSubKey = ac.REG_PATH + Conversions.ToString(global::g.kk.abej()) + subKey;
 				value = RuntimeHelpers.GetObjectValue(Microsoft.Win32.Registry.GetValue(defaultSubKey, valueName, ""));
-				// Same null rule as above: null means the fallback key is missing, and a present
+				// Here null means the fallback key is missing, and a present
 				// key with no such value gives "".
 				if (value == null)
 				{
