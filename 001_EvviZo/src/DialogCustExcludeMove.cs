@@ -284,7 +284,7 @@ namespace EvviZo
             // all-zero entry is then rewritten as 1 with leading zeros.
             if (tbx.TextLength == ag.GetCustNoDigit())
             {
-                if (Conversions.ToInteger(tbx.Text) == 0)
+                if (Versioned.IsNumeric(tbx.Text) && Conversions.ToInteger(tbx.Text) == 0)
                 {
                     tbx.Text = string.Format((string)global::g.kk.aboq() + ag.GetCustNoDigit().ToString() + (string)global::g.kk.abor(), 1);
                     tbx.SelectionStart = tbx.TextLength;
@@ -298,7 +298,7 @@ namespace EvviZo
             TextBox tbx = (TextBox)sender;
             // Same rule as on Enter, applied after each keystroke, with the cursor moved to the
             // end so typing continues after the replacement.
-            if (tbx.TextLength == ag.GetCustNoDigit() && Conversions.ToInteger(tbx.Text) == 0)
+            if (tbx.TextLength == ag.GetCustNoDigit() && Versioned.IsNumeric(tbx.Text) && Conversions.ToInteger(tbx.Text) == 0)
             {
                 string format = (string)global::g.kk.aboq() + Conversions.ToString(ag.GetCustNoDigit()) + (string)global::g.kk.abor();
                 tbx.Text = string.Format(format, 1);
