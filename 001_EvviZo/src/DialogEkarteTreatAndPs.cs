@@ -669,7 +669,7 @@ namespace EvviZo
                 rng.Data = global::g.kk.ahbp();
                 rng.StyleNew.TextAlign = TextAlignEnum.LeftCenter;
 
-                for (int i = 0; i <= grid.Rows.Count - 1; i++)
+                for (int i = 0; i <= grid.Rows.Count - 2; i++)
                 {
                     if (i % 2 == 0)
                     {
