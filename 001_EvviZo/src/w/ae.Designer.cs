@@ -431,7 +431,7 @@ namespace w
 				c1FlexRing.StyleNew.TextAlign = C1.Win.C1FlexGrid.TextAlignEnum.LeftCenter;
 
 				//見出し列を2行ずつマージ
-				for (int i = 0; i <= c1FlexHaitaT.Rows.Count - 1; i++)
+				for (int i = 0; i <= c1FlexHaitaT.Rows.Count - 2; i++)
 				{
 					if (i % 2 == 0)
 					{
