@@ -143,7 +143,7 @@ using System.Drawing.Imaging;
 				aRange.StyleNew.TextAlign = TextAlignEnum.LeftCenter;
 				// Column 0 is merged over each even row and the row below it, so one label covers
 				// a two-row item.
-				for (i = 0; i <= W1Grid.Rows.Count - 1; i++)
+				for (i = 0; i <= W1Grid.Rows.Count - 2; i++)
 				{
 					if ((i % 2) == 0)
 					{
