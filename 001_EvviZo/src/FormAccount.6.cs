@@ -534,9 +534,9 @@ namespace EvviZo
 				{
 				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num2)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num3)),
-				(string)global::g.kk.zae(),
 				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num4)),
+				(string)global::g.kk.zae(),
+				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num3)),
 				(string)global::g.kk.zae(),
 				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num5))
 				};
@@ -556,9 +556,9 @@ namespace EvviZo
 				{
 				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num2)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num3)),
-				(string)global::g.kk.zae(),
 				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num4)),
+				(string)global::g.kk.zae(),
+				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num3)),
 				(string)global::g.kk.zee()
 				};
 				result = string.Concat(array);
