@@ -2593,7 +2593,7 @@ namespace EvviZo
             }
             else if ((length > fourthPos))
             {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, secondPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, fourthPos));
+                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, secondPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, fourthPos));
             }
             else if ((length <= thirdPos))
             {
@@ -2605,7 +2605,7 @@ namespace EvviZo
             }
             else if ((length <= fourthPos))
             {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, secondPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "。";
+                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, secondPos)) + "。";
             }
             return result;
         }
