@@ -834,7 +834,7 @@ namespace EvviZo
 					if (dt_clinic.Rows.Count > 0) {
 						string clinic_name = Conversions.ToString(dt_clinic.Rows[0][(string)global::g.kk.zde()]);
 						string clinic_code = Conversions.ToString(dt_clinic.Rows[0][(string)global::g.kk.zdf()]);
-						items.Add(clinic_code + Strings.Space(5 - global::w.e.GetByteSizeFromString(clinic_code)) + clinic_name);
+						items.Add(clinic_code + Strings.Space(Math.Max(0, 5 - global::w.e.GetByteSizeFromString(clinic_code))) + clinic_name);
 					}
 				}
 				using (SqlDataAdapter da_vet = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_VET + (string)global::g.kk.zdd(), global::w.ac.tsd)) {
@@ -842,7 +842,7 @@ namespace EvviZo
 					da_vet.Fill(dt_vet);
 					foreach (System.Data.DataRow dr in dt_vet.Rows) {
 						string vet_code = Conversions.ToString(dr[(string)global::g.kk.zdi()]);
-						items.Add(vet_code + Strings.Space(5 - global::w.e.GetByteSizeFromString(vet_code)) + Conversions.ToString(dr[(string)global::g.kk.aana()]));
+						items.Add(vet_code + Strings.Space(Math.Max(0, 5 - global::w.e.GetByteSizeFromString(vet_code))) + Conversions.ToString(dr[(string)global::g.kk.aana()]));
 					}
 				}
 				using (SqlDataAdapter da_staff = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_STAFF + (string)global::g.kk.aamy(), global::w.ac.tsd)) {
@@ -850,7 +850,7 @@ namespace EvviZo
 					da_staff.Fill(dt_staff);
 					foreach (System.Data.DataRow dr in dt_staff.Rows) {
 						string staff_code = Conversions.ToString(dr[(string)global::g.kk.aytg()]);
-						items.Add(staff_code + Strings.Space(5 - global::w.e.GetByteSizeFromString(staff_code)) + Conversions.ToString(dr[(string)global::g.kk.aamx()]));
+						items.Add(staff_code + Strings.Space(Math.Max(0, 5 - global::w.e.GetByteSizeFromString(staff_code))) + Conversions.ToString(dr[(string)global::g.kk.aamx()]));
 					}
 				}
 			} catch (Exception ex) {
