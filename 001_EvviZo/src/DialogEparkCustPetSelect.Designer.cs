@@ -1215,7 +1215,7 @@ namespace EvviZo
 					break;
 				case 1:
 				case 2:
-					if (Versioned.IsNumeric(array[0]))
+					if (Versioned.IsNumeric(array[0]) && array[0].Length < 10)
 					{
 						int num3 = Conversions.ToInteger(array[0]);
 						if (num3 >= 1950 && num3 <= 2050)
