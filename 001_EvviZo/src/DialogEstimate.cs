@@ -2799,6 +2799,7 @@ namespace EvviZo
                 string str = string.Concat(textArray);
                 using (SqlDataAdapter adapter = new SqlDataAdapter(str, AppSettingInfo.HnkSQLConnector))
                 {
+                    this.dtRyokinPublicConsts.Clear();
                     adapter.Fill(this.dtRyokinPublicConsts);
                 }
                 this.fnk_showRows(this.dtRyokinPublicConsts);
