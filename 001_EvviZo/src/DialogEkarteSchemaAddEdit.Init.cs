@@ -1327,7 +1327,7 @@ namespace EvviZo
 
 		/// <summary>
 		/// Reads the user's own schema images (not deleted) from the user schema table; their number
-		/// is in its pet_id column, as the user image's delete (btn_p1_category_Click) reads it.
+		/// is in its schema_mst_id column, as the user image's delete (btn_p1_category_Click) reads it.
 		/// </summary>
 		private void bw_load_user_schema()
 		{
@@ -1373,7 +1373,7 @@ namespace EvviZo
 							break;
 						}
 					}
-					SchemaControl p_control = new SchemaControl(Conversions.ToInteger(p_table.Columns.Contains("pet_id") ? p_row["pet_id"] : p_row[0]), p_image);
+					SchemaControl p_control = new SchemaControl(Conversions.ToInteger(p_table.Columns.Contains("schema_mst_id") ? p_row["schema_mst_id"] : p_row[0]), p_image);
 					p_control.SelectThumb += pnl_thumbnail_Control_Click;
 					p_control.DoubleClickThumb += pnl_thumbnail_Control_DoubleClick;
 					p_control.Panel.Left = 2;
