@@ -386,14 +386,14 @@ namespace EvviZo
                 {
                     Top = y;
                 }
-                // The unprintable strip below the printable area is worked out against a 297 mm
-                // page height, so this assumes a portrait A4 length.
-                double num4 = (double)(297f - (float)rectangleF.Y - (float)rectangleF.Height);
-                // A requested bottom margin smaller than the unprintable strip is dropped to zero
-                // rather than raised to the strip.
+                // The unprintable strip below the printable area is worked out against the page
+                // height from the page bounds.
+                double num4 = objPrintDocument.DefaultPageSettings.Bounds.Height * 0.254 - rectangleF.Y - rectangleF.Height;
+                // A requested bottom margin smaller than the unprintable strip is raised to the
+                // strip.
                 if (Btm < num4)
                 {
-                    Btm = 0.0;
+                    Btm = num4;
                 }
                 // Margins are built in hundredths of an inch again (mm / 0.254). The right margin
                 // is always 0. Rounding away from the float values can overflow inside the checked
