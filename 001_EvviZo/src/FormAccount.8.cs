@@ -442,7 +442,7 @@ namespace EvviZo
                         var ps用紙サイズ = ps用紙サイズPapers[i_ps用紙サイズ];
                         if (ps用紙サイズ.PaperName == ps用紙名)
                         {
-                            prnSettings.DefaultPageSettings.PaperSize = ps用紙サイズ;
+                            pd.DefaultPageSettings.PaperSize = ps用紙サイズ;
                             break;
                         }
                     }
@@ -453,12 +453,12 @@ namespace EvviZo
                         i_給紙方法 = _i_給紙方法;
                         if (prnSettings.PaperSources[i_給紙方法].SourceName == ps給紙方法名)
                         {
-                            prnSettings.DefaultPageSettings.PaperSource = prnSettings.PaperSources[i_給紙方法];
+                            pd.DefaultPageSettings.PaperSource = prnSettings.PaperSources[i_給紙方法];
                             break;
                         }
                     }
-                    prnSettings.DefaultPageSettings.Landscape = fland == cls_Glb.const_Landscape;
-                    prnSettings.DefaultPageSettings.Color = fcolor == cls_Glb.const_Color;
+                    pd.DefaultPageSettings.Landscape = fland == cls_Glb.const_Landscape;
+                    pd.DefaultPageSettings.Color = fcolor == cls_Glb.const_Color;
 
                     pd.DefaultPageSettings.PrinterSettings = prnSettings;
                     pd.PrinterSettings = prnSettings;
