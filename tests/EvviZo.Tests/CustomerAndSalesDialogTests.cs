@@ -337,5 +337,29 @@ namespace EvviZo.Tests.Jobs
 			Assert.Empty(stops);
 			Assert.Equal("6001234567", Get<TextBox>(dialog, "tbx_tcard_no").Text);
 		}
+
+		// A pet's chip embed date the box cannot read is refused as the box is left: the box gets back the date it
+		// held when it was entered, not the neutering date's.
+		[Fact]
+		public void UnreadableEmbedDateGivesBackTheEnteredDate()
+		{
+			DialogPetRegisterEdit dialog = new DialogPetRegisterEdit(null, null, DialogPetRegisterEdit.MODE_ADD, new Point(-1, -1), -1);
+			TextBox neuter = Get<TextBox>(dialog, "tbx_neuter_date");
+			TextBox embed = Get<TextBox>(dialog, "tbx_microchip_embed_date");
+			neuter.Text = "2019";
+			Reflect.Call(neuter, "OnEnter", EventArgs.Empty);
+			embed.Text = "2020";
+			Reflect.Call(embed, "OnEnter", EventArgs.Empty);
+			embed.Text = "2020年4月";
+			Exception stop;
+			using (ModalCloser closer = new ModalCloser())
+			{
+				stop = Record.Exception(() => Reflect.Call(embed, "OnLeave", EventArgs.Empty));
+			}
+			dialog.Dispose();
+
+			Assert.Null(stop);
+			Assert.Equal("2020", embed.Text);
+		}
 	}
 }
