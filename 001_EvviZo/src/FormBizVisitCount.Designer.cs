@@ -530,6 +530,7 @@ namespace EvviZo
                 {
                     ProjectData.SetProjectError(ex);
                     var ex2 = ex;
+                    MessageBox.Show(ex2.Message);
                     ProjectData.ClearProjectError();
                 }
                 try
@@ -564,6 +565,7 @@ namespace EvviZo
                 {
                     ProjectData.SetProjectError(ex);
                     var ex2 = ex;
+                    MessageBox.Show(ex2.Message);
                     ProjectData.ClearProjectError();
                 }
 
@@ -599,6 +601,7 @@ namespace EvviZo
                 {
                     ProjectData.SetProjectError(ex);
                     var ex2 = ex;
+                    MessageBox.Show(ex2.Message);
                     ProjectData.ClearProjectError();
                 }
 
