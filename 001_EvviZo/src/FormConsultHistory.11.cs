@@ -240,7 +240,7 @@ namespace EvviZo
 						}
 						DataRow dataRow = array[0];
 						string recordId = (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(dataRow[ResourceStrings.aher()]))) ? Conversions.ToString(dataRow[ResourceStrings.aher()]) : "";
-						bool printed = Conversions.ToInteger(dataTableB.Select(ResourceStrings.anna() + Conversions.ToString(selectedIdList[0]))[0][ResourceStrings.anun()]) == AppConfig.ph;
+						bool printed = Information.IsNumeric(dataRow[ResourceStrings.anun()]) && Conversions.ToInteger(dataRow[ResourceStrings.anun()]) == AppConfig.ph;
 						FormPrintSettingCertificate formPrintSettingCertificate = new FormPrintSettingCertificate(FormPrintSettingCertificate.VACCINE, recordId, printed);
 						formPrintSettingCertificate.ShowDialog(this);
 					}
