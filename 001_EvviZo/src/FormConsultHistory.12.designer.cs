@@ -139,7 +139,7 @@ namespace EvviZo
 				startTemp = 0d;
 			}
 			start = startTemp;
-			lowWidth = System.Convert.ToInt32(Math.Round((baseValue - start) * mst / span));
+			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((baseValue - start) * mst / span));
 			if (baseValue != 0d)
 			{
 				endTemp = limit + span / 4d;
@@ -149,7 +149,7 @@ namespace EvviZo
 				endTemp = limit + span / 3d;
 			}
 			end = endTemp;
-			highWidth = System.Convert.ToInt32(Math.Round((end - limit) * mst / span));
+			highWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((end - limit) * mst / span));
 			{
 				var section = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 
@@ -183,7 +183,7 @@ namespace EvviZo
 
 						number = Conversions.ToDouble(text);
 						markSize = new global::System.Drawing.Size(100, 100);
-						markLeft = System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
+						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
 						if (markLeft <= left)
 						{
 							markLeft = System.Convert.ToInt32(Math.Round(left - markSize.Width / 2d));
