@@ -263,17 +263,17 @@ namespace EvviZo
             rjk.z = (!Information.IsDBNull(row[(string)g.kk.aaun()])) ? row[(string)g.kk.aaun()].ToString() : "";
             rjk.q = (!Information.IsDBNull(row[(string)g.kk.aduy()])) ? row[(string)g.kk.aduy()].ToString() : "";
             rjk.K = (!Information.IsDBNull(row[(string)g.kk.adih()])) ? row[(string)g.kk.adih()].ToString() : "";
-            rjk.mk = Conversions.ToDecimal((!Information.IsDBNull(row[(string)g.kk.aduz()])) ? row[(string)g.kk.aduz()].ToString() : "");
-            rjk.ml = Conversions.ToDecimal((!Information.IsDBNull(row[(string)g.kk.adva()])) ? row[(string)g.kk.adva()].ToString() : "");
+            rjk.mk = (!Information.IsDBNull(row[(string)g.kk.aduz()])) ? Conversions.ToDecimal(row[(string)g.kk.aduz()].ToString()) : 0m;
+            rjk.ml = (!Information.IsDBNull(row[(string)g.kk.adva()])) ? Conversions.ToDecimal(row[(string)g.kk.adva()].ToString()) : 0m;
             rjk.s = (!Information.IsDBNull(row[(string)g.kk.advb()])) ? row[(string)g.kk.advb()].ToString() : "";
             rjk.d = (!Information.IsDBNull(row[(string)g.kk.advc()])) ? row[(string)g.kk.advc()].ToString() : "";
             rjk.y = (!Information.IsDBNull(row[(string)g.kk.advd()])) ? row[(string)g.kk.advd()].ToString() : "";
             rjk.mn = (!Information.IsDBNull(row[(string)g.kk.adve()])) ? row[(string)g.kk.adve()].ToString() : "";
             rjk.t = (!Information.IsDBNull(row[(string)g.kk.advf()])) ? row[(string)g.kk.advf()].ToString() : "";
             rjk.M = (!Information.IsDBNull(row[(string)g.kk.advg()])) ? row[(string)g.kk.advg()].ToString() : "";
-            rjk.mo = Conversions.ToBoolean((!Information.IsDBNull(row[(string)g.kk.advh()])) ? row[(string)g.kk.advh()].ToString() : "");
-            rjk.mp = Conversions.ToBoolean((!Information.IsDBNull(row[(string)g.kk.advi()])) ? row[(string)g.kk.advi()].ToString() : "");
-            rjk.mq = Conversions.ToDecimal((!Information.IsDBNull(row[(string)g.kk.advj()])) ? row[(string)g.kk.advj()].ToString() : "");
+            rjk.mo = (!Information.IsDBNull(row[(string)g.kk.advh()])) ? Conversions.ToBoolean(row[(string)g.kk.advh()].ToString()) : false;
+            rjk.mp = (!Information.IsDBNull(row[(string)g.kk.advi()])) ? Conversions.ToBoolean(row[(string)g.kk.advi()].ToString()) : false;
+            rjk.mq = (!Information.IsDBNull(row[(string)g.kk.advj()])) ? Conversions.ToDecimal(row[(string)g.kk.advj()].ToString()) : 0m;
             rjk.E = (!Information.IsDBNull(row[(string)g.kk.aatn()])) ? row[(string)g.kk.aatn()].ToString() : "";
             if (row.Table.Columns.Contains((string)g.kk.acpi()))
             {
