@@ -48,17 +48,17 @@ namespace EvviZo
             nqt.L = !Information.IsDBNull(r[(string)g.kk.adip()]) ? Conversions.ToString(r[(string)g.kk.adip()]) : "";
             nqt.B = !Information.IsDBNull(r[(string)g.kk.advn()]) ? Conversions.ToString(r[(string)g.kk.advn()]) : "";
             nqt.U = !Information.IsDBNull(r[(string)g.kk.adil()]) ? Conversions.ToString(r[(string)g.kk.adil()]) : "";
-            nqt.mk = Conversions.ToDecimal(!Information.IsDBNull(r[(string)g.kk.aduz()]) ? r[(string)g.kk.aduz()].ToString() : "");
-            nqt.ml = Conversions.ToDecimal(!Information.IsDBNull(r[(string)g.kk.adva()]) ? r[(string)g.kk.adva()].ToString() : "");
+            nqt.mk = !Information.IsDBNull(r[(string)g.kk.aduz()]) ? Conversions.ToDecimal(r[(string)g.kk.aduz()].ToString()) : 0m;
+            nqt.ml = !Information.IsDBNull(r[(string)g.kk.adva()]) ? Conversions.ToDecimal(r[(string)g.kk.adva()].ToString()) : 0m;
             nqt.s = !Information.IsDBNull(r[(string)g.kk.advb()]) ? r[(string)g.kk.advb()].ToString() : "";
             nqt.d = !Information.IsDBNull(r[(string)g.kk.advc()]) ? r[(string)g.kk.advc()].ToString() : "";
             nqt.y = !Information.IsDBNull(r[(string)g.kk.advd()]) ? r[(string)g.kk.advd()].ToString() : "";
             nqt.mn = !Information.IsDBNull(r[(string)g.kk.adve()]) ? r[(string)g.kk.adve()].ToString() : "";
             nqt.t = !Information.IsDBNull(r[(string)g.kk.advf()]) ? r[(string)g.kk.advf()].ToString() : "";
             nqt.M = !Information.IsDBNull(r[(string)g.kk.advg()]) ? r[(string)g.kk.advg()].ToString() : "";
-            nqt.mo = Conversions.ToBoolean(!Information.IsDBNull(r[(string)g.kk.advh()]) ? r[(string)g.kk.advh()].ToString() : "");
-            nqt.mp = Conversions.ToBoolean(!Information.IsDBNull(r[(string)g.kk.advi()]) ? r[(string)g.kk.advi()].ToString() : "");
-            nqt.mq = Conversions.ToDecimal(!Information.IsDBNull(r[(string)g.kk.advj()]) ? r[(string)g.kk.advj()].ToString() : "");
+            nqt.mo = !Information.IsDBNull(r[(string)g.kk.advh()]) ? Conversions.ToBoolean(r[(string)g.kk.advh()].ToString()) : false;
+            nqt.mp = !Information.IsDBNull(r[(string)g.kk.advi()]) ? Conversions.ToBoolean(r[(string)g.kk.advi()].ToString()) : false;
+            nqt.mq = !Information.IsDBNull(r[(string)g.kk.advj()]) ? Conversions.ToDecimal(r[(string)g.kk.advj()].ToString()) : 0m;
             nqt.E = !Information.IsDBNull(r[(string)g.kk.aatn()]) ? r[(string)g.kk.aatn()].ToString() : "";
             if (r.Table.Columns.Contains((string)g.kk.acpi()))
             {
