@@ -1441,8 +1441,8 @@ namespace EvviZo
 							if (reserveTable.Rows.Count > 0 && (Operators.CompareString(nextDate, "", false) == 0 || (Information.IsDate(reserveTable.Rows[0][(string)global::g.kk.zqn()]) && DateAndTime.DateDiff(DateInterval.Day, Conversions.ToDate(nextDate), Conversions.ToDate(reserveTable.Rows[0][(string)global::g.kk.zqn()]), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) < 0L)))
 							{
 								nextDate = Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.zqn()]);
-								nextTime = Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.zqi()]);
-								nextReason = Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.abby()]);
+								nextTime = Information.IsDBNull(reserveTable.Rows[0][(string)global::g.kk.zqi()]) ? "" : Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.zqi()]);
+								nextReason = Information.IsDBNull(reserveTable.Rows[0][(string)global::g.kk.abby()]) ? "" : Conversions.ToString(reserveTable.Rows[0][(string)global::g.kk.abby()]);
 							}
 						}
 					}
