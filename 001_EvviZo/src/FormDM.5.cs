@@ -577,7 +577,15 @@ namespace EvviZo
                     // In quoted mode only the outer quotes of the whole line are trimmed. Fields
                     // are then split on ahys, which removes the inner quote pairs along with the
                     // delimiter.
-                    strHeader = strHeader.Trim('"');
+                    if (strHeader.StartsWith("\""))
+                    {
+                        strHeader = strHeader.Substring(1);
+                    }
+
+                    if (strHeader.EndsWith("\""))
+                    {
+                        strHeader = strHeader.Substring(0, strHeader.Length - 1);
+                    }
                     headers = Strings.Split(strHeader, (string)global::g.kk.ahys(), -1, CompareMethod.Binary);
                 }
                 else
