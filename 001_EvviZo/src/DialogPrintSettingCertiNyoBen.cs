@@ -588,12 +588,17 @@ namespace EvviZo
 					birthday = parts[0] + "" + parts[1] + "";
 					break;
 				case 2:
-					// Three parts are passed through unchanged. Conversions.ToDate throws
-					// InvalidCastException if the text does not parse as a date.
+					// Three parts are passed through unchanged.
 					break;
 				default:
 					target.Text = "";
 					return;
+			}
+
+			if (!Information.IsDate(birthday))
+			{
+				target.Text = "";
+				return;
 			}
 
 			string[] age = Common.GetAgeAndMonth(Conversions.ToDate(birthday));
