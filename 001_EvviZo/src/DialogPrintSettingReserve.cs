@@ -168,10 +168,10 @@ namespace EvviZo
                 // This is half the spare printable width, so the block is centred. With 203.2 mm
                 // printable and a 200 mm block, each side gets 1.6 mm.
                 double side = (areaMm.Width - widthMm) / 2d;
-                // If the block is wider than the printable area, it falls back to the area's own X
-                // offset rather than using a negative gap.
+                // If the block is wider than the printable area, the gap is zero rather than
+                // negative, so the block starts at the area's own left edge.
                 if (side < 0d)
-                    side = area.X * 0.254;
+                    side = 0d;
 
                 // The left edge is measured from the page edge, so the printer's unprintable X
                 // offset is added before the centring gap.
