@@ -373,12 +373,12 @@ namespace EvviZo
                 RectangleF rectangleF = new RectangleF((float)(printableArea.X * 0.254), (float)(printableArea.Y * 0.254), (float)(printableArea.Width * 0.254), (float)(printableArea.Height * 0.254));
 
                 // The left offset centres the content width inside the printable width. If the
-                // content is wider than that area, the offset falls back to the printer's own left
-                // edge instead of going negative.
+                // content is wider than that area, the offset is zero instead of going negative,
+                // so the content starts at the printer's own left edge.
                 double num2 = (rectangleF.Width - num) / 2.0;
                 if (num2 < 0.0)
                 {
-                    num2 = printableArea.X * 0.254;
+                    num2 = 0.0;
                 }
                 double num3 = rectangleF.X + num2;
                 double y = rectangleF.Y;
