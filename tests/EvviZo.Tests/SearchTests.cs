@@ -1,3 +1,5 @@
+using System;
+using System.Windows.Forms;
 using EvviZo;
 using Xunit;
 
@@ -16,6 +18,17 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Click(main.childFormSearch, handler);
 
 			Assert.Equal(Reflect.Mode(modeName), main.mode_prev);
+		}
+
+		// A date condition box left with a bare number too long for a year keeps the text as typed.
+		[Fact]
+		public void LongNumberInDateBoxIsLeftAsTyped()
+		{
+			FormSearch search = Reflect.ShowScreen(Reflect.Mode("MODE_SEARCH")).childFormSearch;
+			TextBox lastVisit = (TextBox)Reflect.Get(search, "TextBoxCustLastVisit");
+			lastVisit.Text = "12345678901";
+			Reflect.Call(lastVisit, "OnLeave", EventArgs.Empty);
+			Assert.Equal("12345678901", lastVisit.Text);
 		}
 	}
 }
