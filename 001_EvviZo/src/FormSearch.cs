@@ -1396,7 +1396,7 @@ namespace EvviZo
 					DateTime destDate2;
 					if (Information.IsNumeric(targetStr.Substring(2)))
 					{
-						int destYear2 = Conversions.ToInteger(targetStr.Substring(2));
+						int destYear2 = Math.Abs(Conversions.ToDouble(targetStr.Substring(2))) < 9999 ? Conversions.ToInteger(targetStr.Substring(2)) : 0;
 						if (destYear2 > 0 & destYear2 < 9999)
 						{
 							tbx.Text = currentYearType + string.Format((string)global::g.kk.abnd(), destYear2);
@@ -1417,7 +1417,7 @@ namespace EvviZo
 					DateTime destDate;
 					if (Information.IsNumeric(targetStr.Substring(1)))
 					{
-						int destYear = Conversions.ToInteger(targetStr.Substring(1));
+						int destYear = Math.Abs(Conversions.ToDouble(targetStr.Substring(1))) < 9999 ? Conversions.ToInteger(targetStr.Substring(1)) : 0;
 						if (destYear > 0 & destYear < 9999)
 						{
 							tbx.Text = clsKind + string.Format((string)global::g.kk.abnd(), destYear);
@@ -1441,7 +1441,7 @@ namespace EvviZo
 					DateTime destDate3;
 					if (Information.IsNumeric(targetStr.Substring(2)))
 					{
-						int destYear3 = Conversions.ToInteger(targetStr.Substring(2));
+						int destYear3 = Math.Abs(Conversions.ToDouble(targetStr.Substring(2))) < 9999 ? Conversions.ToInteger(targetStr.Substring(2)) : 0;
 						if (destYear3 > 0 & destYear3 < 9999)
 						{
 							tbx.Text = currentYearType2 + string.Format((string)global::g.kk.abnd(), destYear3);
@@ -1466,7 +1466,7 @@ namespace EvviZo
 					DateTime destDate4;
 					if (Information.IsNumeric(targetStr.Substring(1)))
 					{
-						int destYear4 = Conversions.ToInteger(targetStr.Substring(1));
+						int destYear4 = Math.Abs(Conversions.ToDouble(targetStr.Substring(1))) < 9999 ? Conversions.ToInteger(targetStr.Substring(1)) : 0;
 						if (destYear4 > 0 & destYear4 < 9999)
 						{
 							tbx.Text = string.Format((string)global::g.kk.abnd(), destYear4);
