@@ -556,6 +556,7 @@ namespace EvviZo
                     if (Operators.ConditionalCompareObjectNotEqual(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
                         e.Style = grid.Styles[this.nqj];
+                        e.DrawCell();
                     }
                 }
                 else if (Operators.CompareString(colName, (string)kk.zll(), false) == 0 && this.nrg.Rows.Count > 0 && Conversions.ToBoolean(this.nrg.Rows[checked(e.Row - grid.Rows.Fixed)][(string)kk.afdj()]))
@@ -578,6 +579,7 @@ namespace EvviZo
                     if (Operators.ConditionalCompareObjectNotEqual(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
                         e.Style = grid.Styles[this.nqk];
+                        e.DrawCell();
                     }
                 }
                 else if (Operators.CompareString(colName, (string)kk.afbn(), false) == 0)
