@@ -220,5 +220,30 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(new[] { Reflect.WacStop, (string)global::g.kk.atia(), Reflect.WacStop }, Messages(seen));
 			Assert.NotEqual(DialogResult.OK, dialog.DialogResult);
 		}
+
+		// A stored birth value that is no date leaves the certificate's age blank when the age is chosen.
+		[Fact]
+		public void CertificateAgeOfABirthThatIsNoDateIsBlank()
+		{
+			FormConsultHistory karte = Reflect.OpenPetKarte();
+			Reflect.Set(Reflect.Get(karte, "mta"), "F", "不明");
+			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.a"), true);
+			DataTable card = new DataTable();
+			foreach (string column in new[] { "代診者", "担当者", "担当理由", "予防済" })
+			{
+				card.Columns.Add(column, column == "担当理由" || column == "予防済" ? typeof(bool) : typeof(string));
+			}
+			card.Rows.Add("", "", false, false);
+			FormPrintSettingCertificate dialog = (FormPrintSettingCertificate)Activator.CreateInstance(typeof(FormPrintSettingCertificate), Reflect.Any, null, new object[] { FormPrintSettingCertificate.KYOKEN, owner, Reflect.Get(karte, "mta"), card.Rows[0] }, null);
+			string age = null;
+			Work(dialog, d =>
+			{
+				Get<RadioButton>(d, "rbtn_pet_birth_va").Checked = true;
+				Get<RadioButton>(d, "rbtn_pet_age_va").Checked = true;
+				age = Get<Label>(d, "lbl_pet_va").Text;
+			});
+
+			Assert.Equal("", age);
+		}
 	}
 }
