@@ -206,7 +206,8 @@ namespace EvviZo
                 sqlCommand.CommandText = "BEGIN TRANSACTION " + PCK7SYS1.ac.d + " ";
                 sqlCommand.ExecuteNonQuery();
                 sqlCommand.CommandText = "SELECT TENPO_CD FROM TBL_SALES WHERE TENPO_CD = " + as2 + " ";
-                if (Information.IsDBNull(sqlCommand.ExecuteScalar()))
+                object tenpoValue = sqlCommand.ExecuteScalar();
+                if (tenpoValue == null || Information.IsDBNull(tenpoValue))
                 {
                     var2 = false;
                 }
@@ -339,7 +340,8 @@ namespace EvviZo
                 sqlCommand.CommandText = "BEGIN TRANSACTION " + PCK7SYS1.ac.d + " ";
                 sqlCommand.ExecuteNonQuery();
                 sqlCommand.CommandText = "SELECT TENPO_CD FROM TBL_SALES WHERE TENPO_CD = " + as2 + " ";
-                if (Information.IsDBNull(sqlCommand.ExecuteScalar()))
+                object tenpoValue = sqlCommand.ExecuteScalar();
+                if (tenpoValue == null || Information.IsDBNull(tenpoValue))
                 {
                     var2 = false;
                 }
@@ -623,7 +625,8 @@ namespace EvviZo
                 sqlCommand.CommandText = "BEGIN TRANSACTION " + PCK7SYS1.ac.d + " ";
                 sqlCommand.ExecuteNonQuery();
                 sqlCommand.CommandText = "SELECT TENPO_CD FROM TBL_SALES WHERE TENPO_CD = " + as2 + " ";
-                if (Information.IsDBNull(sqlCommand.ExecuteScalar()))
+                object tenpoValue = sqlCommand.ExecuteScalar();
+                if (tenpoValue == null || Information.IsDBNull(tenpoValue))
                 {
                     var2 = false;
                 }
