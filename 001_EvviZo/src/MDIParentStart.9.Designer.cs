@@ -381,6 +381,7 @@ namespace EvviZo
                     int resultAttempt = 0;
                     do
                     {
+                        resultFile.Refresh();
                         if (resultFile.Exists)
                         {
                             try
