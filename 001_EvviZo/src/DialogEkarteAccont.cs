@@ -2586,6 +2586,9 @@ namespace EvviZo {
             } else if (col == flxdetail.Cols.IndexOf((string)global::g.kk.yzm())) {
                 flxdetail.ImeMode = ImeMode.Off;
                 string cellValue = Conversions.ToString(flxdetail[e.Row, e.Col]);
+                if (string.IsNullOrEmpty(cellValue)) {
+                    return;
+                }
                 // A discount rate that contains the percent marker keeps its text, with the minus
                 // sign removed. A plain amount is stored negated elsewhere, so it is multiplied by
                 // -1 to show a positive number while editing. For example, a stored -300 is edited
