@@ -275,6 +275,32 @@ namespace EvviZo.Tests.Jobs
 			Assert.IsType<TypeInitializationException>(lastStop.InnerException);
 		}
 
+		// A detail with no discount opens its empty discount cell for editing (the typed text then stops at the byte
+		// count's encoding, a hidden string, so the edit is cancelled).
+		[Fact]
+		public void PaneDetailOpensItsEmptyDiscount()
+		{
+			UserCtrlEkarteAccount pane = new UserCtrlEkarteAccount(-1, "K-1", null, Pet());
+			Form host = new Form();
+			host.Controls.Add(pane);
+			bool opened = false;
+			List<Form> seen;
+			List<Exception> stops = Reflect.ShowDialogWorked(host, () =>
+			{
+				C1FlexGrid details = DetailsOf(pane);
+				details.Cols.Count = 4;
+				details.Cols[3].Name = "discount";
+				details.Rows.Count = details.Rows.Fixed + 1;
+				details[details.Rows.Fixed, "ryokin_name"] = "点滴";
+				details.StartEditing(details.Rows.Fixed, 3);
+				opened = details.Editor != null;
+				details.FinishEditing(true);
+			}, out seen);
+
+			Assert.IsType<EvaluateException>(Assert.Single(stops));
+			Assert.True(opened);
+		}
+
 		// A stored spec whose row cannot be read (w.ac): the pane says so, as its lock check does, and 今日 is taken back.
 		[Fact]
 		public void PaneTakesBackWhatItCannotLock()
