@@ -80,16 +80,15 @@ namespace EvviZo
             if (Operators.CompareString(text, "", false) != 0)
             {
                 string name = global::w.ac.REG_PATH + global::g.kk.abej() + text;
-                value = Registry.GetValue(name, strPrinterName, "");
+                value = Registry.GetValue(name, strPrinterName, null);
             }
             else
             {
                 value = null;
             }
 			string result;
-            // Registry.GetValue returns null when the key itself does not exist, and the default
-            // "" when only the value is missing. Both an empty value and a missing key end in the
-            // caller's default.
+            // Registry.GetValue returns null, the default given here, when the key or the value is
+            // missing; the shared key is then read. An empty value ends in the caller's default.
             if (value != null)
             {
                 string text2 = Conversions.ToString(value);
@@ -104,7 +103,7 @@ namespace EvviZo
             }
             else
             {
-                // This is the fallback for when the device-specific key is absent. It reads the
+                // This is the fallback for when the device-specific value is absent. It reads the
                 // same value name from a shared key before giving up and using strValue.
                 text = (string)global::g.kk.abes();
                 string name2 = global::w.ac.REG_PATH + global::g.kk.abej() + text;
