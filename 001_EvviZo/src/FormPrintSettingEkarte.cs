@@ -157,10 +157,9 @@ namespace EvviZo
             {
                 // ユーザ毎のレジストリ
                 var sw_path = global::w.ac.REG_PATH + (string)g.kk.abej() + temp_stn;
-                // The default "" means a missing value comes back as "", not null. The shared-key
-                // lookup below then runs only when the key itself is missing or the sheet type is
-                // unknown.
-                RegistryValue = Microsoft.Win32.Registry.GetValue(sw_path, ItemName, "");
+                // A missing key or value comes back as the null default given here, so the
+                // shared-key lookup below runs for either, as for an unknown sheet type.
+                RegistryValue = Microsoft.Win32.Registry.GetValue(sw_path, ItemName, null);
             }
             else
             {
