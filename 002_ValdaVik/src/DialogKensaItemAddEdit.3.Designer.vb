@@ -1,4 +1,0 @@
-Partial Class DialogKensaItemAddEdit
-    Inherits System.Windows.Forms.Form
-
-End Class

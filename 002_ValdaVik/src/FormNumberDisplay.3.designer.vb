@@ -1,4 +1,0 @@
-Partial Class FormNumberDisplay
-    Inherits System.Windows.Forms.Form
-
-End Class
