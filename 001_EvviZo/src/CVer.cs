@@ -3,18 +3,18 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// Helpers the DM screen's date boxes and its surname box call (FormDM.4.cs:331-375). The surname box's
+	/// Helpers the DM screen's date boxes and its surname box call (FormDM.TB名字_MouseClick, FormDM.TB日付1_to_Leave). The surname box's
 	/// helper throws NotSupportedException.
 	/// </summary>
 	internal static class CVer
 	{
-		// FormDM.4.cs:349,375: is the text a valid date; on failure message holds the text shown to the user.
+		// FormDM.TB日付1_from_Leave, FormDM.TB日付1_to_Leave: is the text a valid date; on failure message holds the text shown to the user.
 		internal static bool DatePicker(string text, ref string message)
 		{
 			return global::w.e.a(text, ref message);
 		}
 
-		// FormDM.4.cs:331 (the surname box's MouseClick)
+		// FormDM.TB名字_MouseClick (the surname box's MouseClick)
 		internal static void コード挿入1_clsFormDMref(object sender, EventArgs e)
 		{
 			throw new NotSupportedException("CVer.コード挿入1_clsFormDMref");

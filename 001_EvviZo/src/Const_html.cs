@@ -3,7 +3,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace EvviZo
 {
 	/// <summary>
-	/// The pieces FormConsultHistory.4 (makeLinedHtml) joins into one INSERT of a urine test row: the table, the
+	/// The pieces FormConsultHistory.makeLinedHtml joins into one INSERT of a urine test row: the table, the
 	/// column list (the line's number, then the row's columns in the order the values follow), the values.
 	/// </summary>
 	internal static class Const_html

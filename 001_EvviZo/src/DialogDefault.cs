@@ -23,7 +23,7 @@ namespace EvviZo
 			Load += DialogDefault_Load;
 		}
 
-		// FormDM.4.cs passes hidden texts (g.kk accessors, typed object) as message and title.
+		// FormDM.TB生年月日_from_Leave passes hidden texts (g.kk accessors, typed object) as message and title.
 		public DialogDefault(object msg, object title, MessageBoxButtons buttons, Icon icon)
 			: this(Conversions.ToString(msg), Conversions.ToString(title), buttons, icon)
 		{

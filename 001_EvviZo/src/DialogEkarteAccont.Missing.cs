@@ -10,19 +10,19 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:1905 (Load): the spec sets.
+		// DialogEkarteAccont_Load (Load): the spec sets.
 		private void load_set_spec()
 		{
 			UserCtrlEkarteAccount.ShowSets(this.c1fg_specset);
 		}
 
-		// .cs:1907,2055 (Load, the fee display type chosen) and the display type's radios: the fees picked shown again.
+		// DialogEkarteAccont_Load, btn_ryokin_disp_type_Click (Load, the fee display type chosen) and the display type's radios: the fees picked shown again.
 		private void DisplatContents()
 		{
 			this.output_element_by_selectget(this.ohRowsDisplatTax);
 		}
 
-		// .cs:1912 (Load, a stored spec): its diagnoses and onset dates in their boxes (the columns the last spec is read by).
+		// DialogEkarteAccont_Load (Load, a stored spec): its diagnoses and onset dates in their boxes (the columns the last spec is read by).
 		private void load_spec(int flag_transfer)
 		{
 			DataTable spec = UserCtrlEkarteAccount.ReadBySpecId(global::w.ac.TBL_SPEC, flag_transfer);
@@ -36,7 +36,7 @@ namespace EvviZo
 			this.tbx_onsetdate2_pf.Text = Conversions.ToString(row["onset_date2"]);
 		}
 
-		// .cs:1913 (Load, a stored spec): its details, in their pairs of rows (single_header).
+		// DialogEkarteAccont_Load (Load, a stored spec): its details, in their pairs of rows (single_header).
 		private void load_spec_detail(int flag_transfer)
 		{
 			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
@@ -44,7 +44,7 @@ namespace EvviZo
 			this.single_header(this.c1fg_spec_detail);
 		}
 
-		// .cs:1925 (Load): the settings an account works with, as the account screen (FormAccount.LoadMasterData) and the
+		// load_retuner (Load): the settings an account works with, as the account screen (FormAccount.LoadMasterData) and the
 		// sales entry (w.ae.xU) read them: the spec account setting the details are drawn by, the insurances.
 		private void input_load_common_data()
 		{
@@ -53,14 +53,14 @@ namespace EvviZo
 			global::w.ag.LoadInsPlan();
 		}
 
-		// .cs:1926 (Load): the karte's number and the pet's name, which the copy and the last spec hand on.
+		// load_retuner (Load): the karte's number and the pet's name, which the copy and the last spec hand on.
 		private void load_karte_info()
 		{
 			this.lbl_karte_no.Text = this.ohKarteItem.aao;
 			this.lbl_pet_name.Text = this.ohKarteItem.c;
 		}
 
-		// .cs:1930 (Load): each category button holds its category's number, which its MouseClick reads (as FormAccount's
+		// load_retuner (Load): each category button holds its category's number, which its MouseClick reads (as FormAccount's
 		// category buttons do).
 		private void load_returner_Event()
 		{
@@ -71,14 +71,14 @@ namespace EvviZo
 			}
 		}
 
-		// .cs:1931 (Load): the fee and set lists as list grids (init_grid).
+		// load_retuner (Load): the fee and set lists as list grids (init_grid).
 		private void load_returner_Eval()
 		{
 			this.init_grid(this.c1fg_contents);
 			this.init_grid(this.c1fg_specset);
 		}
 
-		// .cs:1946 (OK): a stored spec is saved only while no other computer holds its lock; else who holds it is told.
+		// btn_ok_Click (OK): a stored spec is saved only while no other computer holds its lock; else who holds it is told.
 		private bool can_save_spec(int flag_transfer)
 		{
 			if (global::w.e.LockSpec(flag_transfer))
@@ -89,21 +89,21 @@ namespace EvviZo
 			return false;
 		}
 
-		// .cs:2088,2159 (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
+		// dbtn_consult_categories_MouseClick, input_element_by_selectget (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
 		// order (as FormAccount's fee list shows them).
 		private void output_element_by_selectget(DataRow[] rows)
 		{
 			UserCtrlEkarteAccount.ShowRows(this.c1fg_contents, rows, this.ohTableVFD);
 		}
 
-		// .cs:2246 (OK): the spec holds details (the account screen and the sales entry refuse an account without any:
+		// save_spec (OK): the spec holds details (the account screen and the sales entry refuse an account without any:
 		// CheckDetailCount, ValidateHasItems); without any this save asks first.
 		private bool is_input_complete()
 		{
 			return this.c1fg_spec_detail.Rows.Count > this.c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .cs:2249 (OK): the onset dates entered are dates (the check their boxes have in the treatment pane and the
+		// save_spec (OK): the onset dates entered are dates (the check their boxes have in the treatment pane and the
 		// account screen); a wrong one is told and keeps the dialog open.
 		private bool check_spec_input()
 		{
@@ -120,7 +120,7 @@ namespace EvviZo
 			return true;
 		}
 
-		// .cs:2252 (OK, after the checks): what a spec and its details write (the columns and statements of TBL_SPEC and
+		// save_spec (OK, after the checks): what a spec and its details write (the columns and statements of TBL_SPEC and
 		// TBL_SPEC_DETAIL) no piece shows; the account screen's own save (FormAccount.SaveAccount) is left the same way.
 		// save_spec shows the failure and the dialog stays open.
 		private bool insert_spec()
@@ -128,7 +128,7 @@ namespace EvviZo
 			throw new NotSupportedException("DialogEkarteAccont.insert_spec");
 		}
 
-		// .cs:2824,2828 (the sort button, and the column sort cancelled): the details in the order of their group (the
+		// c1fg_spec_detail_BeforeSort, btn_sort_spec_detail_Click (the sort button, and the column sort cancelled): the details in the order of their group (the
 		// column the account screen sorts by), each detail kept with its note row.
 		private void sort_spec_detail_rows()
 		{

@@ -125,7 +125,7 @@ namespace EvviZo
 			rbtn_insert.Checked = InsertMode;
 		}
 
-		// The item list asks after OK whether the last treatment replaces the entered one (UserCtrlEkarteItemList.cs:1288):
+		// The item list asks after OK whether the last treatment replaces the entered one (UserCtrlEkarteItemList.OnLastDoClick):
 		// it does unless the dialog was left in insert mode.
 		internal bool IsOverwrite
 		{

@@ -861,7 +861,7 @@ namespace EvviZo
 
 		// The memo kept before takes the text written: its comment row (the row's first column, as
 		// the karte's comment button takes it) gets the text and the time of the change, in the
-		// columns the karte reads a comment by (FormConsultHistory.6.cs).
+		// columns the karte reads a comment by.
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
 			if (MessageBox.Show(modMain.MESSAGE_EKARTE_18, modMain.MESSAGE_CAPTION_3, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != System.Windows.Forms.DialogResult.Yes)

@@ -11,14 +11,14 @@ namespace EvviZo
 	{
 		// Members the other pieces of the class call; each names its callers.
 
-		// .cs:75
+		// DialogEkarteMemo_Load
 		private void SetComment()
 		{
 			// The memo's template phrases.
 			GetCommentTemplate();
 		}
 
-		// .cs:77,116
+		// DialogEkarteMemo_Load, btn_ok_Click
 		private void SetMedicalGrid()
 		{
 			// The phrase masters are read once; each group's tab lists its categories.
@@ -32,7 +32,7 @@ namespace EvviZo
 			SetCategoryGrid(c1fg_treat_category, _grp_id_treat);
 		}
 
-		// .cs:78
+		// DialogEkarteMemo_Load
 		private void InitMedicineInput()
 		{
 			// The pet's doses so far, and the medicines of every efficacy.
@@ -40,8 +40,8 @@ namespace EvviZo
 			SetEfficacyTypeAll();
 		}
 
-		// .cs:142 (the memo insert): the memo becomes a comment row of its consult, in the columns the
-		// karte reads a comment by (FormConsultHistory.6.cs EditConsultComment); its values go on the
+		// btn_ok_Click (the memo insert): the memo becomes a comment row of its consult, in the columns the
+		// karte reads a comment by (EditConsultComment); its values go on the
 		// command, to which the caller appends the identity select.
 		private string GetInsCmdConsultHistory(SqlCommand cmd, int history_id)
 		{
@@ -53,7 +53,7 @@ namespace EvviZo
 				+ ") VALUES (@history_id, 0, '', @memo, '', 0, 0, @co_update);";
 		}
 
-		// .cs:490
+		// cbbx_efficacy_type_SelectedIndexChanged
 		private void SetMedicineList()
 		{
 			// The medicines of the chosen efficacy (all for the first entry) that hold the search word;
@@ -71,7 +71,7 @@ namespace EvviZo
 			}
 		}
 
-		// .cs:508,526
+		// SetEfficacyTypeAll, SetEfficacyTypeByMedicalType
 		private void SetEfficacyTypeItems(List<string> items)
 		{
 			cbbx_efficacy_type.Items.Clear();

@@ -13,7 +13,7 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:418 (ReloadSpecDetail: a spec chosen in the spec lists): the chosen spec's details (m_dt4SpecData, by the spec's
+		// ReloadSpecDetail: a spec chosen in the spec lists: the chosen spec's details (m_dt4SpecData, by the spec's
 		// id) in the simple detail list.
 		private void ShowSpecDetail()
 		{
@@ -23,14 +23,14 @@ namespace EvviZo
 			UserCtrlEkarteAccount.ShowRows(c1fg_spec_detail_simple, rows, m_dt4SpecData);
 		}
 
-		// .cs:977 (AddSpec, after a fee item or a set went to the account): the account pane's masters and lists read again,
+		// AddSpec, after a fee item or a set went to the account: the account pane's masters and lists read again,
 		// as its LoadData says a caller may run it.
 		private void RefreshAccount()
 		{
 			m_EkarteAccount.LoadData();
 		}
 
-		// .cs:1050 (AddSpecByCode, once the item was added): the consult's specs and their details read again (LoadSpecData),
+		// AddSpecByCode, once the item was added: the consult's specs and their details read again (LoadSpecData),
 		// listed by their sheet number (the column the account screen numbers its sheets by); the last is shown.
 		private void RefreshSpecList()
 		{

@@ -289,7 +289,7 @@ namespace EvviZo
 			}
 		}
 
-		// The count the treatment entry reads back (DialogEkarteTreatAndPs.cs:974) under its short name.
+		// The count the treatment entry reads back (DialogEkarteTreatAndPs.AddSpec) under its short name.
 		internal int cxh
 		{
 			get { return spec_count; }

@@ -1,6 +1,6 @@
 namespace EvviZo
 {
-	// The print settings FormDM.PrintReport (FormDM.8.Designer.cs:13-74) reads from this dialog under their short
+	// The print settings FormDM.PrintReport reads from this dialog under their short
 	// names: the printer name shown, and paper, orientation, colour and paper source in declaration order.
 	public partial class DialogPrintSettingDm
 	{

@@ -341,43 +341,43 @@ namespace EvviZo
 		// The handlers the designer wrappers and the constructor wire, and the Load steps. No piece holds their
 		// bodies: they throw NotSupportedException.
 
-		// .Designer.cs:102 (btn_prt_setting Click)
+		// btn_prt_setting Click
 		private void el(object sender, EventArgs e)
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.el");
 		}
 
-		// .Designer.cs:182 (btn_preview Click)
+		// btn_preview Click
 		private void eu(object sender, EventArgs e)
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.eu");
 		}
 
-		// .Designer.cs:230 (btn_print Click)
+		// btn_print Click
 		private void N(object sender, EventArgs e)
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.N");
 		}
 
-		// .cs:42 (Shown)
+		// DialogPrintSettingEstimate (Shown)
 		private void glp(object sender, EventArgs e)
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.glp");
 		}
 
-		// .cs:64 (the print timer's Tick)
+		// DialogPrintSettingEstimate_Load (the print timer's Tick)
 		private void glq(object sender, EventArgs e)
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.glq");
 		}
 
-		// .cs:60 (Load)
+		// DialogPrintSettingEstimate_Load (Load)
 		private void x()
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.x");
 		}
 
-		// .cs:61 (Load)
+		// DialogPrintSettingEstimate_Load (Load)
 		private void x8()
 		{
 			throw new NotSupportedException("DialogPrintSettingEstimate.x8");

@@ -107,7 +107,7 @@ namespace EvviZo
 			tbx_ps_set_name.Text = m_ps_set_name;
 		}
 
-		// The set name the treatment entry reads back after OK (DialogEkarteTreatAndPs.cs:540) under its short name.
+		// The set name the treatment entry reads back after OK (DialogEkarteTreatAndPs.SavePsSet) under its short name.
 		internal string gxf
 		{
 			get { return m_ps_set_name; }

@@ -13,136 +13,136 @@ namespace EvviZo
 		// labels of the deposit and payment edits show and hide their edit panels (BillingForm names them
 		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
 
-		// .4.Designer.cs:76 (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
+		// PhotoButton (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
 		private void vo(object sender, EventArgs e)
 		{
 			_tbx_diagnosis1_anicom_ipet.Text = kuf.diagnosis1;
 			_tbx_diagnosis2_anicom_ipet.Text = kuf.diagnosis2;
 		}
 
-		// .4.Designer.cs:101 (_btn_do_last_diag2_pf Click): the second diagnosis and its onset date of the spec's insurance data.
+		// CancelButton2 (_btn_do_last_diag2_pf Click): the second diagnosis and its onset date of the spec's insurance data.
 		private void xm(object sender, EventArgs e)
 		{
 			_tbx_diagnosis2_pf.Text = kuf.diagnosis2;
 			_tbx_onsetdate2_pf.Text = kuf.onset_date2;
 		}
 
-		// .4.Designer.cs:126 (_btn_do_last_diag1_pf Click): the first diagnosis and its onset date of the spec's insurance data.
+		// DeleteButton2 (_btn_do_last_diag1_pf Click): the first diagnosis and its onset date of the spec's insurance data.
 		private void xu(object sender, EventArgs e)
 		{
 			_tbx_diagnosis1_pf.Text = kuf.diagnosis1;
 			_tbx_onsetdate1_pf.Text = kuf.onset_date1;
 		}
 
-		// .4.Designer.cs:152 (_btn_attending_default_page1 Click): the attending back to the list's first entry, the default.
+		// BottomButton (_btn_attending_default_page1 Click): the attending back to the list's first entry, the default.
 		private void qf(object sender, EventArgs e)
 		{
 			_cbbx_attending.SelectedIndex = _cbbx_attending.Items.Count > 0 ? 0 : -1;
 		}
 
-		// .4.Designer.cs:179 (_btn_cashier_default Click): the cashier back to the list's first entry, the default.
+		// ExportButton (_btn_cashier_default Click): the cashier back to the list's first entry, the default.
 		private void qC(object sender, EventArgs e)
 		{
 			_cbbx_cashier.SelectedIndex = _cbbx_cashier.Items.Count > 0 ? 0 : -1;
 		}
 
-		// .4.Designer.cs:459 (_cbx_multi_auto_print CheckedChanged): while the spec sheets print with the payment, their print button is not needed.
+		// ActiveCheckBox2 (_cbx_multi_auto_print CheckedChanged): while the spec sheets print with the payment, their print button is not needed.
 		private void Kt(object sender, EventArgs e)
 		{
 			koz.Enabled = !knq.Checked;
 		}
 
-		// .4.Designer.cs:806 (_btn_multi_point Click)
+		// ClearButton (_btn_multi_point Click)
 		private void Kz(object sender, EventArgs e)
 		{
 			ShowPointDialog();
 		}
 
-		// .4.Designer.cs:845 (_cbx_multi_userflag2 CheckedChanged; cbx_userflag2 too)
+		// BreedCheckBox (_cbx_multi_userflag2 CheckedChanged; cbx_userflag2 too)
 		private void Kd(object sender, EventArgs e)
 		{
 			kwk = ((CheckBox)sender).Checked;
 		}
 
-		// .4.Designer.cs:870 (_cbx_multi_userflag1 CheckedChanged; cbx_userflag1 too)
+		// NeuteredCheckBox2 (_cbx_multi_userflag1 CheckedChanged; cbx_userflag1 too)
 		private void KK(object sender, EventArgs e)
 		{
 			kwj = ((CheckBox)sender).Checked;
 		}
 
-		// .4.Designer.cs:954 (_btn_multi_paydate Click): the calendar under the account date.
+		// NewButton (_btn_multi_paydate Click): the calendar under the account date.
 		private void Kr(object sender, EventArgs e)
 		{
 			SetTextBox_DateTime(kot);
 		}
 
-		// .4.Designer.cs:993 (_btn_multi_pay Click)
+		// EditButton (_btn_multi_pay Click)
 		private void Ky(object sender, EventArgs e)
 		{
 			Pay();
 		}
 
-		// .4.Designer.cs:1032 (_btn_multi_print_specsheet Click)
+		// CloseButton2 (_btn_multi_print_specsheet Click)
 		private void K1(object sender, EventArgs e)
 		{
 			ShowPrintSettingSpecSheet(false);
 		}
 
-		// .4.Designer.cs:1085 (_lbl_multi_close_paymentedit Click)
+		// SearchLabel (_lbl_multi_close_paymentedit Click)
 		private void Kw(object sender, EventArgs e)
 		{
 			_pnl_multi_payment_edit.Visible = false;
 		}
 
-		// .4.Designer.cs:1124 (_rbtn_multi_payment_creditcardall CheckedChanged): the amounts of the pets' accounts again.
+		// ActionButton05 (_rbtn_multi_payment_creditcardall CheckedChanged): the amounts of the pets' accounts again.
 		private void KW(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1174 (_rbtn_multi_payment_cashall CheckedChanged): the amounts of the pets' accounts again.
+		// ActionButton06 (_rbtn_multi_payment_cashall CheckedChanged): the amounts of the pets' accounts again.
 		private void K7(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1199 (_rbtn_multi_payment_none CheckedChanged): the amounts of the pets' accounts again.
+		// ActionButton07 (_rbtn_multi_payment_none CheckedChanged): the amounts of the pets' accounts again.
 		private void Kh(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1252 (_lbl_multi_open_depositedit Click)
+		// HelpLabel (_lbl_multi_open_depositedit Click)
 		private void qm(object sender, EventArgs e)
 		{
 			_pnl_multi_deposit_edit.Visible = true;
 		}
 
-		// .4.Designer.cs:1319 (_lbl_multi_close_depositedit Click)
+		// BackLabel (_lbl_multi_close_depositedit Click)
 		private void qP(object sender, EventArgs e)
 		{
 			_pnl_multi_deposit_edit.Visible = false;
 		}
 
-		// .4.Designer.cs:1372 (_rbtn_multi_deposit_payoff CheckedChanged): the amounts of the pets' accounts again.
+		// ActionButton08 (_rbtn_multi_deposit_payoff CheckedChanged): the amounts of the pets' accounts again.
 		private void K9(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1397 (_rbtn_multi_deposit_usepart CheckedChanged): the amounts of the pets' accounts again.
+		// NoRadioButton (_rbtn_multi_deposit_usepart CheckedChanged): the amounts of the pets' accounts again.
 		private void Kx(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1422 (_rbtn_multi_deposit_none_use CheckedChanged): the amounts of the pets' accounts again.
+		// FormPanel08 (_rbtn_multi_deposit_none_use CheckedChanged): the amounts of the pets' accounts again.
 		private void Kc(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.Designer.cs:1447 (_tbx_multi_deposit_apply Leave): the deposit used, as a number.
+		// InputTextBox (_tbx_multi_deposit_apply Leave): the deposit used, as a number.
 		private void Kb(object sender, EventArgs e)
 		{
 			TextBox box = (TextBox)sender;
@@ -150,38 +150,38 @@ namespace EvviZo
 			box.Text = ksw.ToString((string)global::g.kk.yie());
 		}
 
-		// .4.Designer.cs:1448 (_tbx_multi_deposit_apply Enter)
+		// InputTextBox (_tbx_multi_deposit_apply Enter)
 		private void KF(object sender, EventArgs e)
 		{
 			TextBox_SelectAll(sender, e);
 		}
 
-		// .4.Designer.cs:1449 (_tbx_multi_deposit_apply TextChanged): the deposit used, as the single account's box takes it.
+		// InputTextBox (_tbx_multi_deposit_apply TextChanged): the deposit used, as the single account's box takes it.
 		private void KQ(object sender, EventArgs e)
 		{
 			UsePointTextBox_TextChanged(sender, e);
 		}
 
-		// .4.cs:126 (_cbx_multi_unpaid_notpay CheckedChanged)
+		// AccountCheckBox1 (_cbx_multi_unpaid_notpay CheckedChanged)
 		private void Kg(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.cs:218 (_lbl_multi_open_paymentedit Click)
+		// AccountLabel10 (_lbl_multi_open_paymentedit Click)
 		private void Ka(object sender, EventArgs e)
 		{
 			_pnl_multi_payment_edit.Visible = true;
 		}
 
-		// .4.cs:294 (_btn_multi_next_prev Click): between the pets' spec sheets and their insurance.
+		// AccountButton1 (_btn_multi_next_prev Click): between the pets' spec sheets and their insurance.
 		private void q4(object sender, EventArgs e)
 		{
 			knr.Visible = !knr.Visible;
 			kns.Visible = !knr.Visible;
 		}
 
-		// .4.cs:346 (_rbtn_pet_multi CheckedChanged): the accounts of all the pets together.
+		// AccountRadioButton1 (_rbtn_pet_multi CheckedChanged): the accounts of all the pets together.
 		private void qu(object sender, EventArgs e)
 		{
 			kul = kqo.Checked;
@@ -189,31 +189,31 @@ namespace EvviZo
 			OnRefreshEvent(sender, e);
 		}
 
-		// .4.cs:398 (_lbl_open_depositedit Click)
+		// AccountLabel16 (_lbl_open_depositedit Click)
 		private void G9(object sender, EventArgs e)
 		{
 			_pnl_deposit_edit.Visible = true;
 		}
 
-		// .4.cs:422 (_lbl_close_depositedit Click)
+		// AccountLabel17 (_lbl_close_depositedit Click)
 		private void Gx(object sender, EventArgs e)
 		{
 			_pnl_deposit_edit.Visible = false;
 		}
 
-		// .4.cs:446 (_lbl_open_paymentedit Click)
+		// AccountLabel18 (_lbl_open_paymentedit Click)
 		private void zu(object sender, EventArgs e)
 		{
 			_pnl_payment_edit.Visible = true;
 		}
 
-		// .4.cs:470 (_lbl_close_paymentedit Click)
+		// AccountLabel19 (_lbl_close_paymentedit Click)
 		private void zm(object sender, EventArgs e)
 		{
 			_pnl_payment_edit.Visible = false;
 		}
 
-		// .4.cs:664 (_cbbx_specselect_edit_disp SelectedIndexChanged): the sheet left keeps its insurance data (kuf), and
+		// AccountComboBox1 (_cbbx_specselect_edit_disp SelectedIndexChanged): the sheet left keeps its insurance data (kuf), and
 		// the chosen sheet's is on the screen.
 		private void br(object sender, EventArgs e)
 		{
@@ -233,7 +233,7 @@ namespace EvviZo
 			v();
 		}
 
-		// .4.cs:688 (_btn_copy_spec_detail Click): the spec's details are kept for pasting (btn_paste_spec).
+		// AccountButton2 (_btn_copy_spec_detail Click): the spec's details are kept for pasting (btn_paste_spec).
 		private void c8(object sender, EventArgs e)
 		{
 			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_spec_detail;
@@ -251,7 +251,7 @@ namespace EvviZo
 			new DialogSpecDetailCopyPaste(kup ? 0 : -1, spec_detail_copy_itemlist.Count).ShowDialog(this);
 		}
 
-		// .4.cs:714 (_tbx_diagnosis1_anicom_ipet_disp Leave): a changed diagnosis goes into the insurance data.
+		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Leave): a changed diagnosis goes into the insurance data.
 		private void KS(object sender, EventArgs e)
 		{
 			if (krj.Text == kwc)
@@ -262,13 +262,13 @@ namespace EvviZo
 			_tbx_diagnosis1_anicom_ipet.Text = krj.Text;
 		}
 
-		// .4.cs:715 (_tbx_diagnosis1_anicom_ipet_disp Enter): the text before the edit.
+		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Enter): the text before the edit.
 		private void KM(object sender, EventArgs e)
 		{
 			kwc = krj.Text;
 		}
 
-		// .4.cs:742 (_tbx_diagnosis2_anicom_ipet_disp Leave)
+		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Leave)
 		private void K2(object sender, EventArgs e)
 		{
 			if (krk.Text == kwc)
@@ -279,68 +279,68 @@ namespace EvviZo
 			_tbx_diagnosis2_anicom_ipet.Text = krk.Text;
 		}
 
-		// .4.cs:743 (_tbx_diagnosis2_anicom_ipet_disp Enter)
+		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Enter)
 		private void KE(object sender, EventArgs e)
 		{
 			kwc = krk.Text;
 		}
 
-		// .4.cs:797 (_btn_print_specsheet_setting_only Click)
+		// AccountButton3 (_btn_print_specsheet_setting_only Click)
 		private void KX(object sender, EventArgs e)
 		{
 			ShowPrintSettingSpecSheet(true);
 		}
 
-		// .4.cs:821 (_btn_multi_print_specsheet_setting_only Click)
+		// AccountButton4 (_btn_multi_print_specsheet_setting_only Click)
 		private void KN(object sender, EventArgs e)
 		{
 			ShowPrintSettingSpecSheet(true);
 		}
 
-		// .4.cs:845 (_btn_print_receipt_withdrawal_setting_only Click): the print settings of the deposit receipt, without printing.
+		// AccountButton5 (_btn_print_receipt_withdrawal_setting_only Click): the print settings of the deposit receipt, without printing.
 		private void KA(object sender, EventArgs e)
 		{
 			frm_printsetting_receipt = new FormPrintSettingReceipt(FormPrintSettingReceipt.ReceiptType.DepositWithdrawal, true);
 			frm_printsetting_receipt.ShowDialog(this);
 		}
 
-		// .4.cs:980 (Shown): the focus waits on the dummy button, so no box starts in its edit.
+		// FormAccount (Shown): the focus waits on the dummy button, so no box starts in its edit.
 		private void z3(object sender, EventArgs e)
 		{
 			_btn_dummy.Focus();
 		}
 
-		// .4.Designer.cs:909 (_tbx_multi_account_date KeyPress)
+		// NameTextBox (_tbx_multi_account_date KeyPress)
 		private void wp(object sender, KeyPressEventArgs e)
 		{
 			TextBox_KeyPress(sender, e);
 		}
 
-		// .8.Designer.cs:468 (discount tooltip Popup)
+		// InitToolTip (discount tooltip Popup)
 		private void kym(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			throw new NotSupportedException("FormAccount.kym");
 		}
 
-		// .8.Designer.cs:482 (insurance payment tooltip Popup)
+		// InitNoteToolTip (insurance payment tooltip Popup)
 		private void kyn(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			throw new NotSupportedException("FormAccount.kyn");
 		}
 
-		// .8.cs:943 (spec sheet print setting FormClosed)
+		// Ф.υ (spec sheet print setting FormClosed)
 		private void c(object sender, FormClosedEventArgs e)
 		{
 			frm_printsetting_specsheet.Dispose();
 		}
 
-		// .9.cs:100 (fee item drop-down FormClosed): the fees of the category's chosen item.
+		// Accessors.SetDropDownItems (fee item drop-down FormClosed): the fees of the category's chosen item.
 		private void DropDownItems_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			SetKamoku(kuy, Conversions.ToInteger(frm_item.ret));
 		}
 
-		// .6.designer.cs:523 (onset date calendar FormClosed; the piece names it g, which the namespace g hides): the picked day.
+		// ShowCalendarForFirstDate (onset date calendar FormClosed; the piece names it g, which the namespace g hides): the picked day.
 		private void FirstDateCalendar_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			FormCalendar calendar = (FormCalendar)sender;
@@ -351,7 +351,7 @@ namespace EvviZo
 			calendar.Dispose();
 		}
 
-		// .6.designer.cs:541 (second onset date calendar FormClosed)
+		// ShowCalendarForSecondDate (second onset date calendar FormClosed)
 		private void F(object sender, FormClosedEventArgs e)
 		{
 			FormCalendar calendar = (FormCalendar)sender;
@@ -362,43 +362,43 @@ namespace EvviZo
 			calendar.Dispose();
 		}
 
-		// .4.cs:1160: the constructor's designer call, made (in the VB order) after the fields have their starting values.
+		// FormAccount: the constructor's designer call, made (in the VB order) after the fields have their starting values.
 		private void wlq()
 		{
 			InitializeComponent();
 		}
 
-		// .4.cs:1177 (LoadMasterData, after the fee tables)
+		// LoadMasterData, after the fee tables
 		private void woa()
 		{
 			throw new NotSupportedException("FormAccount.woa");
 		}
 
-		// .4.cs:1187 (LoadMasterData)
+		// LoadMasterData
 		private void wmv()
 		{
 			throw new NotSupportedException("FormAccount.wmv");
 		}
 
-		// .4.cs:1201 (FormAccount_Load)
+		// FormAccount_Load
 		private void wmu()
 		{
 			throw new NotSupportedException("FormAccount.wmu");
 		}
 
-		// .4.cs:1238 (ReturnToSpecList: may the screen be left; the same question as the main window's customer buttons ask)
+		// ReturnToSpecList: may the screen be left; the same question as the main window's customer buttons ask
 		private bool wov()
 		{
 			return wb();
 		}
 
-		// .4.cs:1240 (ReturnToSpecList): the spec the screen holds is let go (J).
+		// ReturnToSpecList: the spec the screen holds is let go (J).
 		private void wE()
 		{
 			J(kuf.spec_id);
 		}
 
-		// .4.cs:1277, .8.cs:505 (before FormHiding is raised): the calendar and the item drop-down the screen opened close with it.
+		// RaiseFormHiding, wnv (before FormHiding is raised): the calendar and the item drop-down the screen opened close with it.
 		private void wnz()
 		{
 			if (frm_calendar != null)
@@ -412,13 +412,13 @@ namespace EvviZo
 			kxn.Stop();
 		}
 
-		// .5.Designer.cs:103,157,194 (after a discount/deposit entry): the amount billed, the owner's share.
+		// DiscountTextBox_Validating, UsePointTextBox_TextChanged, FirstPayTextBox_TextChanged (after a discount/deposit entry): the amount billed, the owner's share.
 		private void wnp()
 		{
 			kta = wmb();
 		}
 
-		// .5.Designer.cs:104,158,195,336 (recalculation): the payment split as its choice says, and the amounts shown.
+		// DiscountTextBox_Validating, UsePointTextBox_TextChanged, FirstPayTextBox_TextChanged, Recalc_Changed (recalculation): the payment split as its choice says, and the amounts shown.
 		private void wnq()
 		{
 			if (_rbtn_payment_cashall.Checked)
@@ -444,49 +444,49 @@ namespace EvviZo
 			_lbl_remain_result.Text = (kta - ktb - ktc - ksw).ToString(format);
 		}
 
-		// .5.cs:220 (after the fee display type is chosen): the fees shown again.
+		// cmd_shwy_Click (after the fee display type is chosen): the fees shown again.
 		private void wox()
 		{
 			a(kuw);
 		}
 
-		// .6.cs:138
+		// ResetSheet
 		private void N(int p0)
 		{
 			throw new NotSupportedException("FormAccount.N");
 		}
 
-		// .6.cs:259 (SQL text)
+		// LoadAccountList (SQL text)
 		private string wok(int p0, int p1)
 		{
 			throw new NotSupportedException("FormAccount.wok");
 		}
 
-		// .6.cs:667 (InTax)
+		// CalculateInsuranceAmount (InTax)
 		private int wlz()
 		{
 			throw new NotSupportedException("FormAccount.wlz");
 		}
 
-		// .6.cs:671 (OutTax/Free)
+		// CalculateInsuranceAmount (OutTax/Free)
 		private int woq()
 		{
 			throw new NotSupportedException("FormAccount.woq");
 		}
 
-		// .6.cs:680 (InTax)
+		// CalculateInsuranceAmount (InTax)
 		private int wor()
 		{
 			throw new NotSupportedException("FormAccount.wor");
 		}
 
-		// .6.cs:684 (OutTax/Free)
+		// CalculateInsuranceAmount (OutTax/Free)
 		private int G()
 		{
 			throw new NotSupportedException("FormAccount.G");
 		}
 
-		// .6.designer.cs:417, .7.cs:87: the spec's insurance data (kuf) on the screen, and the amounts again.
+		// SetSpecInsurance, __n4e07408562bedb8b60ce05c1: the spec's insurance data (kuf) on the screen, and the amounts again.
 		private void v()
 		{
 			_lbl_ins_planname.Text = kuf.ins_planname;
@@ -507,92 +507,92 @@ namespace EvviZo
 			wnq();
 		}
 
-		// .6.designer.cs:449 (detail count): the rows of the detail list.
+		// CheckDetailCount (detail count): the rows of the detail list.
 		private int wlw()
 		{
 			return _c1fg_spec_detail.Rows.Count - _c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .6.designer.cs:465, .8.cs:556 (first amount): the insurance's share.
+		// CheckNegativeAmounts, D (first amount): the insurance's share.
 		private int wmd()
 		{
 			return CalculateInsuranceAmount(kuf.is_use);
 		}
 
-		// .6.designer.cs:475 (second amount): the owner's share, the subtotal less the discount, the points used and the insurance's share.
+		// CheckNegativeAmounts (second amount): the owner's share, the subtotal less the discount, the points used and the insurance's share.
 		private int wmb()
 		{
 			return Convert.ToInt32(ksn - kuf.pt_use) - kso - wmd();
 		}
 
-		// .7.Designer.cs:409
+		// gb
 		private void gQ()
 		{
 			throw new NotSupportedException("FormAccount.gQ");
 		}
 
-		// .7.Designer.cs:456
+		// D
 		private void woj(System.Data.DataRow[] p0)
 		{
 			throw new NotSupportedException("FormAccount.woj");
 		}
 
-		// .7.Designer.cs:473 (_cbbx_multi_payment_creditcardcorp SelectedIndexChanged): like the options of its payment group,
+		// Ke (_cbbx_multi_payment_creditcardcorp SelectedIndexChanged): like the options of its payment group,
 		// the amounts of the pets' accounts again.
 		private void wms()
 		{
 			OnRefreshEvent(kpf, EventArgs.Empty);
 		}
 
-		// .7.cs:723 (current balance)
+		// cb (current balance)
 		private decimal wna()
 		{
 			throw new NotSupportedException("FormAccount.wna");
 		}
 
-		// .7.Designer.cs:524
+		// wmt
 		private decimal wnb()
 		{
 			throw new NotSupportedException("FormAccount.wnb");
 		}
 
-		// .7.cs:93
+		// __n4e07408562bedb8b60ce05c1
 		private void wmp()
 		{
 			throw new NotSupportedException("FormAccount.wmp");
 		}
 
-		// .7.cs:92
+		// __n4e07408562bedb8b60ce05c1
 		private void wod()
 		{
 			throw new NotSupportedException("FormAccount.wod");
 		}
 
-		// .7.cs:90
+		// __n4e07408562bedb8b60ce05c1
 		private void h(bool p0)
 		{
 			throw new NotSupportedException("FormAccount.h");
 		}
 
-		// .7.cs:45 (attending of the insurance spec)
+		// q7 (attending of the insurance spec)
 		private string q()
 		{
 			return _cbbx_attending.Text;
 		}
 
-		// .8.cs:861
+		// kyh
 		private void wlr()
 		{
 			throw new NotSupportedException("FormAccount.wlr");
 		}
 
-		// .8.Designer.cs:230
+		// IsAccountPrinterReady
 		private global::w.W wlu()
 		{
 			throw new NotSupportedException("FormAccount.wlu");
 		}
 
-		// .5.cs:338,654 (Activated, and the detail list's own column sort cancelled): the details in the order of their group.
+		// FormAccount_Activated, FlexGrid_SortSetting (Activated, and the detail list's own column sort cancelled): the details in the order of their group.
 		private void I()
 		{
 			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_spec_detail;
@@ -603,43 +603,43 @@ namespace EvviZo
 			grid.Sort(C1.Win.C1FlexGrid.SortFlags.Ascending, grid.Cols.IndexOf((string)global::g.kk.yiw()));
 		}
 
-		// .7.cs:91
+		// __n4e07408562bedb8b60ce05c1
 		private void j(int p0)
 		{
 			throw new NotSupportedException("FormAccount.j");
 		}
 
-		// .5.Designer.cs:685
+		// CreateReport
 		private void x(ref C1.C1Report.C1Report p0)
 		{
 			throw new NotSupportedException("FormAccount.x");
 		}
 
-		// .8.cs:216, .8.Designer.cs:74
+		// c, SetReportScripts
 		private void kyd(ref C1.C1Report.C1Report p0)
 		{
 			throw new NotSupportedException("FormAccount.kyd");
 		}
 
-		// .7.cs:437
+		// kyd
 		private C1.C1Report.C1Report kyd(string p0, DialogPrintSettingBillReceipt p1)
 		{
 			throw new NotSupportedException("FormAccount.kyd");
 		}
 
-		// .7.cs:191
+		// a
 		private C1.C1Report.C1Report a(string p0, DialogPrintSettingBillReceipt p1)
 		{
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// .4.cs:1367 (items of a fee category)
+		// RyokinButton_MouseClick (items of a fee category)
 		private System.Collections.Generic.List<string[]> a(int p0)
 		{
 			return SetCategory(p0);
 		}
 
-		// .4.cs:1390, .5.cs:96: the chosen fees in the fee list (none while no fee is chosen).
+		// RyokinButton_MouseClick, SetKamoku: the chosen fees in the fee list (none while no fee is chosen).
 		private void a(System.Data.DataRow[] p0)
 		{
 			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_contents;
@@ -654,25 +654,25 @@ namespace EvviZo
 			}
 		}
 
-		// .6.cs:229
+		// LoadAccountList
 		private global::w.ac.DataSet_SpecIns a(System.Data.DataRow p0)
 		{
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// .7.Designer.cs:622
+		// Q
 		private string a(int p0, System.Data.DataRow p1)
 		{
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// .7.cs:89
+		// __n4e07408562bedb8b60ce05c1
 		private void a(string p0, bool p1)
 		{
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// .8.Designer.cs:407
+		// PrintReports
 		private System.Drawing.Printing.Margins a(string p0, System.Drawing.Printing.PrintDocument p1, double p2)
 		{
 			throw new NotSupportedException("FormAccount.a");
@@ -686,62 +686,62 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.SaveAccount");
 		}
 
-		// .9.cs:88
+		// Accessors.SetPetId
 		private void GetAccount(bool p0)
 		{
 			throw new NotSupportedException("FormAccount.GetAccount");
 		}
-		// .7.Designer.cs:317 (after w.e.xhr)
+		// __n4e07408562bedb8b60ce05c1 (after w.e.xhr)
 		private void J(string p0)
 		{
 			throw new NotSupportedException("FormAccount.J");
 		}
 
-		// .6.cs:585, .7.Designer.cs:105 (the sibling of __n7902699be42c8a8e46fbbb45(DataTable))
+		// CheckVisitor, CheckSpecTimeStamp (the sibling of __n7902699be42c8a8e46fbbb45(DataTable))
 		private void __n7902699be42c8a8e46fbbb45(bool p0)
 		{
 			throw new NotSupportedException("FormAccount.__n7902699be42c8a8e46fbbb45");
 		}
 
-		// .7.cs:200,446 (fills the bill/receipt report from the print setting dialog)
+		// a, kyd (fills the bill/receipt report from the print setting dialog)
 		private void a(DialogPrintSettingBillReceipt p0, C1.C1Report.C1Report p1)
 		{
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// .7.cs:358 (the receipt report of PrintAccountReceipt; the piece names it w, which the namespace w hides)
+		// the receipt report of PrintAccountReceipt; the piece names it w, which the namespace w hides
 		private C1.C1Report.C1Report CreateReceiptReport(string p0, DialogPrintSettingBillReceipt p1)
 		{
 			throw new NotSupportedException("FormAccount.CreateReceiptReport");
 		}
 
-		// .8.cs:365 (get_report)
+		// get_report
 		private C1.C1Report.C1Report a(string p0, cls_seikyu_select_sql.CLS_SEIKYU_ITEMS p1)
 		{
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// .5.Designer.cs:89,109,134 … (is the entered text a number; else the caller shows its message)
+		// DiscountTextBox_Validating, ChangeAmount_TextChanged, UsePointTextBox_TextChanged … (is the entered text a number; else the caller shows its message)
 		private bool wos(string text)
 		{
 			return Versioned.IsNumeric(text);
 		}
 
-		// .5.Designer.cs:91-292, .5.cs:569,603, .7.cs:708, .8.cs:604, w/ae.2.Designer.cs:229 (the number an entry holds, after wos)
+		// DiscountTextBox_Validating, SecondPayTextBox_KeyPress, FlexGrid_ValidatingEdit, FlexGrid_ValidatedEdit, j, wno, ae.GetAccountValue (the number an entry holds, after wos)
 		internal int kyd(string text)
 		{
 			return Versioned.IsNumeric(text) ? Conversions.ToInteger(text) : 0;
 		}
 
-		// .6.designer.cs:229: the components container the tool tips are made in.
+		// InitToolTips: the components container the tool tips are made in.
 		private System.ComponentModel.IContainer jye
 		{
 			get { return components; }
 		}
 
-		// Controls the pieces name by their short names: the remains (.5.Designer.cs:109, coloured while something remains),
-		// the payment label and its copy in the payment edit panel (.7.Designer.cs:480,487), the amount of the deposit
-		// entry (.8.cs:604). The balances of .7.cs:727 and .7.Designer.cs:536 are not evident from the code.
+		// Controls the pieces name by their short names: the remains (ChangeAmount_TextChanged, coloured while something remains),
+		// the payment label and its copy in the payment edit panel (K8, Kv), the amount of the deposit
+		// entry (wno). The balances of cb and wop are not evident from the code.
 		private Control uyd { get { return _lbl_remain_result; } }
 		private Control uyk { get { throw new NotSupportedException("FormAccount.uyk"); } }
 		private Control x1 { get { throw new NotSupportedException("FormAccount.x1"); } }
@@ -751,7 +751,7 @@ namespace EvviZo
 		private Control xp { get { return kqj; } }
 		private Control xv { get { return _tbx_payback_withdrawal_amount; } }
 
-		// The names FormAccount.9.cs (Accessors) gives the fields of the print setting forms, the FormHiding
+		// The names FormAccount.Accessors gives the fields of the print setting forms, the FormHiding
 		// delegate and the fee item drop-down.
 		private FormPrintSettingReceipt _formPrintSettingReceipt { get { return ksj; } set { ksj = value; } }
 		private FormPrintSettingBill _formPrintSettingBill { get { return ksk; } set { ksk = value; } }
@@ -761,7 +761,7 @@ namespace EvviZo
 		private int mAccount_visitor_id;
 		private int mAccount_spec_id;
 
-		// The accessors of FormAccount.9.cs under the names the pieces call them by (.4.cs:920-1343, .7.cs).
+		// The accessors of FormAccount.Accessors under the names the pieces call them by (frm_calendar, frm_item).
 		internal partial class Ф
 		{
 			internal static FormPrintSettingReceipt bbyn(object form)
@@ -809,7 +809,7 @@ namespace EvviZo
 				Accessors.SetDropDownItems(form, value);
 			}
 
-			// .7.cs:249 (ShowPrintForm_Receipt_Deposit_Withdrawal): the receipt of the deposit, numbered (kyd).
+			// ShowPrintForm_Receipt_Deposit_Withdrawal: the receipt of the deposit, numbered (kyd).
 			internal static void bbyl(FormAccount form, bool is_copies)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
@@ -817,13 +817,13 @@ namespace EvviZo
 				form.kyd(dlg);
 			}
 
-			// .7.cs:370 (ShowPrintForm_Bill)
+			// ShowPrintForm_Bill
 			internal static void υ(FormAccount form, bool is_copies, bool is_feeburden)
 			{
 				form.a(new DialogPrintSettingBillReceipt());
 			}
 
-			// .7.cs:481 (ShowPrintForm_Receipt_Normal): the account's receipt under its sequential number.
+			// ShowPrintForm_Receipt_Normal: the account's receipt under its sequential number.
 			internal static void υ(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
@@ -833,7 +833,7 @@ namespace EvviZo
 		}
 
 		// Reached from outside the screen: the spec list marks a changed selection (FormSpecList.cs), and the fee
-		// code rounds the outside tax (FormConsultHistory.11.cs, .6.designer.cs).
+		// code rounds the outside tax (FormConsultHistory.SaveConsultHistory).
 		internal bool Change_On_SelectChanged;
 
 		/// <summary>

@@ -1,7 +1,7 @@
 namespace EvviZo
 {
 	/// <summary>
-	/// The logic pieces of this class (FormAccount.4-.9, .4.Designer) name the fields of FormAccount.Designer.cs by their short
+	/// The logic pieces of this class name the fields of FormAccount.Designer.cs by their short
 	/// names, in declaration order from _lbl_approval_no_cap (kaa, field 48) to _debugLog, skipping the public spec_detail_copy_itemlist;
 	/// these properties join the two. Fields the constructors set (readonly in FormAccount.Designer.cs) and two whose type the code
 	/// names otherwise (kvv, kwn) are fields of their own, and so is kuf, whose members the code sets.

@@ -19,7 +19,7 @@ namespace EvviZo
 		private System.Windows.Forms.ContextMenuStrip mzz;
 		private bool mun;
 		private bool muo;
-		// .11.cs reads the pet (mta), the clinic (msz), the vaccines (mup) and rabies records (mvc) and their
+		// SaveConsultHistory reads the pet (mta), the clinic (msz), the vaccines (mup) and rabies records (mvc) and their
 		// chosen ids (mut, mvh) under these names.
 		private w.x CurrentKarte { get { return mta; } }
 		private System.Windows.Forms.ContextMenuStrip mxb;
@@ -125,7 +125,7 @@ namespace EvviZo
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
 		internal w.a Settings { get { return msz; } }
-		// The drawing pieces (.17.Designer.cs) read the karte's templates (mzl) and the day's tables
+		// The drawing pieces read the karte's templates (mzl) and the day's tables
 		// under these names: the SOAP (myl, read by a), the medical record (mym, wq), the comments
 		// (mwv), the other exams (myo, nak) and the treatment (myp, x); the SOAP's and the comment's
 		// headings carry the record kinds mxm and mxn, as FormConsultHistory2's x and wvh write them.

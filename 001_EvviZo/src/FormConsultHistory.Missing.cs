@@ -10,14 +10,14 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// DialogEkarteAccount_SelectSpec.cs:17,32 (may the karte billing add or edit a spec)
+		// DialogEkarteAccount_SelectSpec.btn_new_Click, DialogEkarteAccount_SelectSpec.btn_add_Click (may the karte billing add or edit a spec)
 		internal bool sub_check_active_chart_num_in_error_status()
 		{
 			// The spec may be added or edited unless another PC holds it.
 			return LockCheckAnotherLock();
 		}
 
-		// .8.Designer.cs:660, .9.cs:254: the filaria exam's edit opens on its row of the pet's filaria
+		// FilariaExamEdit_Click, w9: the filaria exam's edit opens on its row of the pet's filaria
 		// exams (mvi), with the dialog's constructor for a saved exam
 		private void __n1df697c51d78b5ec8221f245(int p0)
 		{
@@ -31,38 +31,38 @@ namespace EvviZo
 			}
 		}
 
-		// .16.cs:86
+		// l
 		private bool __n2c624232cdd221771294dfbb(string p0)
 		{
 			return a((string)global::g.kk.anpq(), p0);
 		}
 
-		// .9.designer.cs:536
+		// OnGraphRequested
 		private void __n2c624232cdd221771294dfbb(bool p0)
 		{
 			graphPanel.Visible = p0;
 		}
 
-		// .16.cs:533
+		// E
 		private void __n46962826b2e1c7df519fc55d(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
 		}
 
-		// .15.cs:130: wvt's delete is wuk's (FormConsultHistory2)
+		// wvt's delete is wuk's (FormConsultHistory2)
 		private void __n7902699be42c8a8e46fbbb45(int p0, string p1)
 		{
 			P(p0);
 		}
 
-		// .14.Designer.cs:515
+		// a
 		private void __nef2d127de37b942baad06145(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.__nef2d127de37b942baad06145");
 		}
 
-		// 8.Designer.cs:287: a heartworm record entered is saved on its consult day with the insert
-		// BuildFilariaSql (.11.cs) makes; no piece writes an edit's changes, so an edit saves nothing (-1)
+		// FilariaAddEdit_FormClosing: a heartworm record entered is saved on its consult day with the insert
+		// BuildFilariaSql makes; no piece writes an edit's changes, so an edit saves nothing (-1)
 		private int a(EvviZo.DialogFilariaAddEdit p0)
 		{
 			if (!p0.m_is_registered)
@@ -72,8 +72,8 @@ namespace EvviZo
 			return AddConsultItem(p0.m_consult_date, (string)global::g.kk.anpv(), historyId => BuildFilariaSql(p0, historyId));
 		}
 
-		// 8.Designer.cs:379 (NomiAddEdit_FormClosing, which bound to a(object) without it): a flea record
-		// entered is saved on its consult day with the insert BuildNomiSql (.11.cs) makes; no piece writes
+		// NomiAddEdit_FormClosing, which bound to a(object) without it: a flea record
+		// entered is saved on its consult day with the insert BuildNomiSql makes; no piece writes
 		// an edit's changes
 		private void a(EvviZo.DialogNomiAddEdit p0)
 		{
@@ -83,7 +83,7 @@ namespace EvviZo
 			}
 		}
 
-		// 8.Designer.cs:458: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
+		// KyokenAddEdit_FormClosing: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
 		private int a(EvviZo.DialogKyokenAddEdit p0)
 		{
 			if (!p0.exb)
@@ -93,37 +93,37 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// 8.Designer.cs:636: the filaria exam entered is saved on its day with the insert .12.cs builds
+		// FilariaExamAdd_FormClosing: the filaria exam entered is saved on its day with the insert a(DialogFilariaExamAdd, int) builds
 		private int a(EvviZo.DialogFilariaExamAdd p0)
 		{
 			return AddConsultItem(p0.m_fila_exam_date, (string)global::g.kk.anqn(), historyId => a(p0, historyId) + (string)global::g.kk.yyi());
 		}
 
-		// 8.Designer.cs:681: the cat exam entered is saved on its day with the insert .12.cs builds
+		// NekoExamAdd_FormClosing: the cat exam entered is saved on its day with the insert a(DialogNekoExamAdd, int) builds
 		private int a(EvviZo.DialogNekoExamAdd p0)
 		{
 			return AddConsultItem(p0.neko_exam_date, (string)global::g.kk.anqj(), historyId => a(p0, historyId));
 		}
 
-		// 8.Designer.cs:758
+		// NyoExamAddEdit_FormClosing
 		private int a(EvviZo.DialogNyoExamAddEdit p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .12.cs:370
+		// a
 		private int a(string p0, System.Data.SqlClient.SqlCommand p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .14.Designer.cs:518
+		// a
 		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .14.Designer.cs:624, .14.Designer.cs:691, .14.Designer.cs:766: the urine or stool certificate
+		// a, wq, nak: the urine or stool certificate
 		// is printed with the printer, paper, orientation and colour its print setting chose, centred
 		// by the setting's margins (two copies when the duplicate is checked)
 		private void a(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
@@ -131,17 +131,17 @@ namespace EvviZo
 			PrintCertificate(p1, p0.lbl_prt_name.Text, p0.name_papersize, p0.m_pp_kbn, p0.string_idx, p0.string_source, document => p0.GetReportMargins(document, p1), p0.cbx_print_dupe.Checked);
 		}
 
-		// .14.Designer.cs:737: the urine exam's part of its certificate, which CreateHistoryReport
+		// wq: the urine exam's part of its certificate, which CreateHistoryReport
 		// (FormConsultHistory_a.cs) makes from the exam's row
 		private C1.C1Report.C1Report a(string p0, System.Data.DataRow p1)
 		{
 			return CreateHistoryReport(p0, p1);
 		}
 
-		// .15.cs:148, .15.cs:178, .15.cs:208, .15.cs:238
+		// v, G, H, r
 		private void a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
 		{
-			// The label print of the record (mxk), as .9.cs's and .10.cs's dispatchers have it.
+			// The label print of the record (mxk), as the other records' dispatchers have it.
 			switch (p0)
 			{
 				case ConsultTypeEnum.Vac:
@@ -173,32 +173,32 @@ namespace EvviZo
 			}
 		}
 
-		// .21.designer.cs:760: the blood exam's edit saved; no piece writes an edit's changes (without this
-		// member the call bound to a(object), the list reader of .12.cs)
+		// ќ.OnKensaDialogClosing: the blood exam's edit saved; no piece writes an edit's changes (without this
+		// member the call bound to a(object), the list reader a(object))
 		private void a(EvviZo.DialogKensaAddEdit p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .16.cs:658
+		// nak
 		private int a(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .9.designer.cs:423
+		// ProcessBloodExamHistory
 		private void a(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// 2.cs:262
+		// EditVitalSign
 		private void a(System.Data.SqlClient.SqlCommand p0, EvviZo.DataSet_Vital p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// 2.cs:559, .14.Designer.cs:525, .14.Designer.cs:600: the blood exam's report goes to the print
+		// a, wq: the blood exam's report goes to the print
 		// setting's preview when it asked for one (m_isPreview), else to its printer
 		private void a(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
 		{
@@ -211,7 +211,7 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// Prints a certificate's report as the karte prints the certificates (.14.Designer.cs
+		/// Prints a certificate's report as the karte prints the certificates (see
 		/// a(FormPrintSettingCertificate, ...)): on the printer, paper, tray, orientation and colour
 		/// chosen, with the margins the print setting gives for the page; a failure is told in a message.
 		/// </summary>
@@ -248,64 +248,64 @@ namespace EvviZo
 			}
 		}
 
-		// .14.Designer.cs:651, .14.Designer.cs:733
+		// a, wq
 		private void a(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .9.cs:245, .9.cs:264, .9.cs:395, .9.cs:414: the record's check before its links' jobs, which
-		// CheckRequestState (.16.Designer.cs) holds
+		// w9, wx, wF, wb: the record's check before its links' jobs, which
+		// CheckRequestState holds
 		private bool a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
 		{
 			return CheckRequestState(p0, p1, ref p2);
 		}
 
-		// .15.Designer.cs:167: the consult's fee items go onto the spec (its id, its number, the fee or
-		// set chosen) within SaveSpec's transaction, as SaveConsultHistory (.11.cs) writes them
+		// SaveSpec: the consult's fee items go onto the spec (its id, its number, the fee or
+		// set chosen) within SaveSpec's transaction, as SaveConsultHistory writes them
 		private void a(System.Data.SqlClient.SqlCommand p0, int p1, int p2, int p3)
 		{
 			SaveConsultHistory(p0, p1, p2, p3);
 		}
 
-		// 2.cs:555
+		// a
 		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// .8.cs:760
+		// BindEntireImage
 		private string BindImagePageList(System.Collections.Generic.List<string> p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.BindImagePageList");
 		}
 
-		// .8.cs:759
+		// BindEntireImage
 		private string BindImageToArea(System.Collections.Generic.List<string> p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.BindImageToArea");
 		}
 
-		// .8.cs:758
+		// BindEntireImage
 		private string BuildImageAreaHeader(System.Data.DataRow p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.BuildImageAreaHeader");
 		}
 
-		// .3.cs:45
+		// AddHistoryItem
 		private object c(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.c");
 		}
 
-		// .10.cs:175, 194, 336, 355, 468, 485, 641, 662: the record's check before a prevention record's
+		// exportConsultCertificate, exportMemo_VaccineV2, exportConsultCertificateFilaria, exportMemoFilaria, exportConsultCertificateNomi, exportMemoNomi, exportConsultCertificateKyoken, exportMemoKyoken: the record's check before a prevention record's
 		// edit or delete is the exams' check (CheckRequestState)
 		private bool checkConsultCertificateOutput(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
 		{
 			return CheckRequestState(p0, p1, ref p2);
 		}
 
-		// .7.cs:372, .7.cs:392, .7.cs:400
+		// FormClosed_Chushi_AdviceSave,
 		private bool CheckIsConsultDate(string p0, string p1)
 		{
 			if (p0 == "fila_exam")
@@ -327,98 +327,98 @@ namespace EvviZo
 			return false;
 		}
 
-		// .10.cs:757
+		// checkMemoTarget
 		private bool checkMemoFilaria(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoFilaria");
 		}
 
-		// .10.cs:765
+		// checkMemoTarget
 		private bool checkMemoKyoken(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoKyoken");
 		}
 
-		// .10.cs:761
+		// checkMemoTarget
 		private bool checkMemoNomi(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoNomi");
 		}
 
-		// .10.cs:729
+		// checkMemoTarget
 		private bool checkMemoType1(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoType1");
 		}
 
-		// .10.cs:733
+		// checkMemoTarget
 		private bool checkMemoType2(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoType2");
 		}
 
-		// .10.cs:737
+		// checkMemoTarget
 		private bool checkMemoType3(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoType3");
 		}
 
-		// .10.cs:741
+		// checkMemoTarget
 		private bool checkMemoType4(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoType4");
 		}
 
-		// .10.cs:745
+		// checkMemoTarget
 		private bool checkMemoType5(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoType5");
 		}
 
-		// .10.cs:749
+		// checkMemoTarget
 		private bool checkMemoType6(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoType6");
 		}
 
-		// .10.cs:753
+		// checkMemoTarget
 		private bool checkMemoVaccine(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkMemoVaccine");
 		}
 
-		// .7.cs:34, .7.cs:360
+		// FormClosed_add_NewNomi, FormClosed_Chushi_AdviceSave
 		private bool CheckSelectedDate(string p0)
 		{
 			return K(p0);
 		}
 
-		// .18.Designer.cs:551
+		// UpdateVitalCommand
 		private void checkUpdateOrInsertDetial(EvviZo.DataSet_Vital p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.checkUpdateOrInsertDetial");
 		}
 
-		// .16.Designer.cs:124
+		// OptionButton_CheckedChanged
 		private void ClearHistoryView()
 		{
 			throw new NotSupportedException("FormConsultHistory.ClearHistoryView");
 		}
 
-		// .17.cs:357
+		// PicBox_Click
 		private void ClearImageSelection()
 		{
 			throw new NotSupportedException("FormConsultHistory.ClearImageSelection");
 		}
 
-		// .17.cs:412
+		// mzz_ItemClicked
 		private void copyPic(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.copyPic");
 		}
 
-		// .10.cs:183: the vaccine record's edit opens on its saved row, as VaccineEdit_Click
-		// (.8.Designer.cs) opens it
+		// exportConsultCertificate: the vaccine record's edit opens on its saved row, as VaccineEdit_Click
+		// opens it
 		private void createHeartGuardFirstSettingToolStripMenuItem(int p0)
 		{
 			System.Data.DataTable table = new System.Data.DataTable();
@@ -431,106 +431,106 @@ namespace EvviZo
 			frm_vac_edit.ShowDialog(this);
 		}
 
-		// .10.cs:651: the rabies record's edit (OpenKyokenEdit, .8.Designer.cs)
+		// exportConsultCertificateKyoken: the rabies record's edit (OpenKyokenEdit)
 		private void createHeartGuardFirstSettingToolStripMenuItem_Kyoken(int p0)
 		{
 			OpenKyokenEdit(p0);
 		}
 
-		// .10.cs:346: the heartworm record's edit (OpenFilariaEdit, .8.Designer.cs)
+		// exportConsultCertificateFilaria: the heartworm record's edit (OpenFilariaEdit)
 		private void createHeartGuardFirstSettingToolStripMenuItemFilaria(int p0)
 		{
 			OpenFilariaEdit(p0);
 		}
 
-		// .10.cs:476: the flea record's edit (OpenNomiEdit, .8.Designer.cs)
+		// exportConsultCertificateNomi: the flea record's edit (OpenNomiEdit)
 		private void createHeartGuardFirstSettingToolStripMenuItemNomi(int p0)
 		{
 			OpenNomiEdit(p0);
 		}
 
-		// .5.cs:108: the stool exam just saved gets its certificate's print setting, as its record's
-		// link offers it (we, .9.cs)
+		// DialogBenExamAddEdit_Closing: the stool exam just saved gets its certificate's print setting, as its record's
+		// link offers it (we)
 		private void displayBenCurrent(int p0)
 		{
 			we(p0);
 		}
 
-		// .18.Designer.cs:310, .18.Designer.cs:335
+		// confLock, selectchange_db
 		private void DispRegDatetime()
 		{
 			throw new NotSupportedException("FormConsultHistory.DispRegDatetime");
 		}
 
-		// .8.cs:620 (yf's copy OnWebBrowserElementClick): the filaria's links go to its dispatcher K
+		// yf's copy OnWebBrowserElementClick: the filaria's links go to its dispatcher K
 		private void ExecuteCeiteDisp(string p0, int p1)
 		{
 			K(p0, p1);
 		}
 
-		// .8.cs:608 (yf's copy OnWebBrowserElementClick): the urine exam's links go to its dispatcher H
+		// yf's copy OnWebBrowserElementClick: the urine exam's links go to its dispatcher H
 		private void ExecuteCreateXray(string p0, int p1)
 		{
 			H(p0, p1);
 		}
 
-		// .8.cs:624 (yf's copy OnWebBrowserElementClick): the flea's links go to its dispatcher s
+		// yf's copy OnWebBrowserElementClick: the flea's links go to its dispatcher s
 		private void ExecuteHoukaDisp(string p0, int p1)
 		{
 			s(p0, p1);
 		}
 
-		// .10.cs:700: the record of the kind is deleted and taken off its consult's items
-		// (RemoveHistoryItem, .3.cs)
+		// exportMemoMainLogic: the record of the kind is deleted and taken off its consult's items
+		// (RemoveHistoryItem)
 		private void executeMemo(string p0, int p1)
 		{
 			RemoveHistoryItem(p0, p1);
 		}
 
-		// .8.cs:616 (yf's copy OnWebBrowserElementClick): the vaccine's links go to its dispatcher q
+		// yf's copy OnWebBrowserElementClick: the vaccine's links go to its dispatcher q
 		private void ExecutePlanDisp(string p0, int p1)
 		{
 			q(p0, p1);
 		}
 
-		// .8.cs:628 (yf's copy OnWebBrowserElementClick): the rabies's links go to its dispatcher d
+		// yf's copy OnWebBrowserElementClick: the rabies's links go to its dispatcher d
 		private void ExecuteSaison(string p0, int p1)
 		{
 			d(p0, p1);
 		}
 
-		// .8.cs:612 (yf's copy OnWebBrowserElementClick): the stool exam's links go to its dispatcher r
+		// yf's copy OnWebBrowserElementClick: the stool exam's links go to its dispatcher r
 		private void ExecuteWebKarte(string p0, int p1)
 		{
 			r(p0, p1);
 		}
 
-		// .7.Designer.cs:1036
+		// IsExistConsultHistory
 		private bool ExistsConsultHistory(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.ExistsConsultHistory");
 		}
 
-		// .8.cs:497
+		// OnResize1
 		private void FlowLayoutPanelResize()
 		{
 			throw new NotSupportedException("FormConsultHistory.FlowLayoutPanelResize");
 		}
 
-		// .10.cs:178, 197, 339, 358, 471, 488, 644, 665, 710, 716: where the exams' links draw the karte
+		// exportConsultCertificate, exportMemo_VaccineV2, exportConsultCertificateFilaria, exportMemoFilaria, exportConsultCertificateNomi, exportMemoNomi, exportConsultCertificateKyoken, exportMemoKyoken, exportMemoMainLogic: where the exams' links draw the karte
 		// again (wsh), the prevention records' do
 		private void focusSearchText()
 		{
 			wsh();
 		}
 
-		// .15.cs:638, .8.Designer.cs:671
+		// Y, NekoExamAdd_FormClosing
 		private bool G(string p0)
 		{
 			return a((string)global::g.kk.anqj(), p0);
 		}
 
-		// .7.cs:347
+		// FormClosed_Chushi_AdviceSave
 		private C1.Win.C1FlexGrid.C1FlexGrid getCurrentActiveGridView(string p0)
 		{
 			if (p0 == "fila_exam")
@@ -552,86 +552,86 @@ namespace EvviZo
 			return null;
 		}
 
-		// .5.cs:101: the stool exam entered is saved on its day with the insert updateSqlOfBenExam
-		// (.5.cs) builds
+		// DialogBenExamAddEdit_Closing: the stool exam entered is saved on its day with the insert updateSqlOfBenExam
+		// builds
 		private int getGABenRowIdx(EvviZo.DialogBenExamAddEdit p0)
 		{
 			return AddConsultItem(p0.ben_exam_date, (string)global::g.kk.anqd(), historyId => updateSqlOfBenExam(historyId, p0.ds_data) + (string)global::g.kk.yyi());
 		}
 
-		// .17.cs:557
+		// Mode_Img_Change
 		private void getGridData(System.Data.DataTable p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.getGridData");
 		}
 
-		// .8.cs:761
+		// BindEntireImage
 		private string GetHtmlResultKantaiImageBtm(System.Collections.Generic.List<string> p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.GetHtmlResultKantaiImageBtm");
 		}
 
-		// .17.cs:452
+		// SaveFileAs
 		private System.Drawing.Image getImageDataFromByte(System.Data.DataRow p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.getImageDataFromByte");
 		}
 
-		// .14.Designer.cs:593
+		// wq
 		private C1.C1Report.C1Report gq(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.gq");
 		}
 
-		// .8.cs:436
+		// OnClickMenuItem
 		private void HistoryDisp(EvviZo.UserCtrlImageData p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.HistoryDisp");
 		}
 
-		// 2.cs:369
+		// wuz
 		private void i(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.i");
 		}
 
-		// .8.cs:498
+		// OnResize1
 		private void ImageDataListResize()
 		{
 			throw new NotSupportedException("FormConsultHistory.ImageDataListResize");
 		}
 
-		// .18.Designer.cs:617, .18.Designer.cs:650
+		// checkUpdateOrInsert,
 		private string insertESpecCommand(int p0, EvviZo.DataSet_Vital p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.insertESpecCommand");
 		}
 
-		// .18.Designer.cs:543
+		// UpdateVitalCommand
 		private string insertSpecCommand(EvviZo.DataSet_Vital p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.insertSpecCommand");
 		}
 
-		// .18.Designer.cs:639
+		// checkUpdateOrInsert
 		private object insertSpecQuery(EvviZo.DataSet_Vital p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.insertSpecQuery");
 		}
 
-		// .18.Designer.cs:541
+		// UpdateVitalCommand
 		private bool isAddNew(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.isAddNew");
 		}
 
-		// .7.cs:37
+		// FormClosed_add_NewNomi
 		private bool isExistNomi(string p0)
 		{
 			return wuw(p0);
 		}
 
-		// .15.cs:602, .15.cs:622, .15.cs:645, .15.cs:659
+		// Z, I, Y, n
 		private bool K(string p0)
 		{
 			try
@@ -649,200 +649,200 @@ namespace EvviZo
 			}
 		}
 
-		// .16.Designer.cs:442
+		// LoadTables
 		private void LoadConsultTables()
 		{
 			throw new NotSupportedException("FormConsultHistory.LoadConsultTables");
 		}
 
-		// .18.Designer.cs:552
+		// UpdateVitalCommand
 		private void LockCheckAnotherLock(string p0, ref w.a p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.LockCheckAnotherLock");
 		}
 
-		// .18.Designer.cs:559
+		// UpdateVitalCommand
 		private void LockDispose()
 		{
 			throw new NotSupportedException("FormConsultHistory.LockDispose");
 		}
 
-		// 2.cs:535
+		// wuk
 		private void m(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.m");
 		}
 
-		// .8.cs:87
+		// MakeExamDataReport
 		private C1.C1Report.C1Report MakeBenSubReport(string p0, System.Data.DataRow p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.MakeBenSubReport");
 		}
 
-		// .8.cs:79: the urine exam's part of the urine and stool certificate (CreateHistoryReport)
+		// MakeExamDataReport: the urine exam's part of the urine and stool certificate (CreateHistoryReport)
 		private C1.C1Report.C1Report MakeNyoSubReport(string p0, System.Data.DataRow p1)
 		{
 			return CreateHistoryReport(p0, p1);
 		}
 
-		// .8.cs:604 (yf's copy OnWebBrowserElementClick): the cat exam's links go to its dispatcher G
+		// yf's copy OnWebBrowserElementClick: the cat exam's links go to its dispatcher G
 		private void MovejpgPageScroll(string p0, int p1)
 		{
 			G(p0, p1);
 		}
 
-		// .8.cs:600 (yf's copy OnWebBrowserElementClick): the filaria exam's links go to its dispatcher v
+		// yf's copy OnWebBrowserElementClick: the filaria exam's links go to its dispatcher v
 		private void MovejpgPageScrollEx(string p0, int p1)
 		{
 			v(p0, p1);
 		}
 
-		// .8.cs:592 (yf's copy OnWebBrowserElementClick): the comment's links go to its dispatcher t
+		// yf's copy OnWebBrowserElementClick: the comment's links go to its dispatcher t
 		private void MoveWebPageScroll(string p0, int p1)
 		{
 			t(p0, p1);
 		}
 
-		// .8.cs:588 (yf's copy OnWebBrowserElementClick): the SOAP's links go to its dispatcher y
+		// yf's copy OnWebBrowserElementClick: the SOAP's links go to its dispatcher y
 		private void MovewebPageScrollEx(string p0, int p1)
 		{
 			y(p0, p1);
 		}
 
-		// .12.cs:319
+		// a
 		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
 
-		// .14.Designer.cs:759
+		// nak
 		private C1.C1Report.C1Report nak(string p0, EvviZo.DialogPrintSettingCertiNyoBen p1)
 		{
 			return MakeExamDataReport(p0, p1);
 		}
 
-		// .9.cs:853
+		// nak
 		private string nak(System.Collections.Generic.List<int> p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
 
-		// .8.cs:499
+		// OnResize1
 		private void NavigationButtonsResize()
 		{
 			throw new NotSupportedException("FormConsultHistory.NavigationButtonsResize");
 		}
 
-		// .16.cs:468, .16.cs:539, .16.cs:544, .16.cs:607
+		// nam, __n66e23d5fd298f615e9c790ab, nan, __n8c1f1046219ddd216a023f79
 		private void nca(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.nca");
 		}
 
-		// .17.cs:554
+		// Mode_Img_Change
 		private void NotEditingDataGridViewChangeProcess()
 		{
 			throw new NotSupportedException("FormConsultHistory.NotEditingDataGridViewChangeProcess");
 		}
 
-		// .5.cs:165, .9.cs:608
+		// benExamItem_Click, wv
 		private void O(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.O");
 		}
 
-		// .18.Designer.cs:522
+		// CallCommand
 		private void PassCommand(object p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.PassCommand");
 		}
 
-		// .17.cs:344
+		// PicBox_DoubleClick
 		private void pic_DoubleClick(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.pic_DoubleClick");
 		}
 
-		// .10.cs:555
+		// createKyotuPrintHtml
 		private string prepareTemplate(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.prepareTemplate");
 		}
 
-		// .10.cs:162, .10.cs:326, .10.cs:456, .10.cs:632
+		// printVaccineLabel, printFilariaLabel, printNomiLabel, printKyotuLabel
 		private void printMainLogic(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.printMainLogic");
 		}
 
-		// .15.cs:124: wvt's edit is wuk's (FormConsultHistory2)
+		// wvt's edit is wuk's (FormConsultHistory2)
 		private void Q(int p0, string p1)
 		{
 			c(p0, p1);
 		}
 
-		// .10.cs:688: a record changed meanwhile: the karte is drawn again (wsh)
+		// exportMemoMainLogic: a record changed meanwhile: the karte is drawn again (wsh)
 		private void refreshList()
 		{
 			wsh();
 		}
 
-		// .10.cs:107, .10.cs:278, .10.cs:430, .10.cs:583
+		// createVaccinePrintHtml, createFilariaPrintHtml, createNomiPrintHtml, createKyotuPrintHtml
 		private void replaceCommonItems(ref string p0, string p1, int p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.replaceCommonItems");
 		}
 
-		// .16.Designer.cs:379, .16.Designer.cs:384, .16.Designer.cs:389, .16.Designer.cs:394
+		// CheckRequestState,
 		private bool RequestCountLimit(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.RequestCountLimit");
 		}
 
-		// .8.cs:596
+		// OnWebBrowserElementClick
 		private object RetrieveExaminationEvent()
 		{
 			// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
 			return wqv();
 		}
 
-		// .17.cs:410
+		// mzz_ItemClicked
 		private void returnMail(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.returnMail");
 		}
 
-		// .18.Designer.cs:312, .18.Designer.cs:337
+		// confLock, selectchange_db
 		private void selectchange_db_sainomi(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.selectchange_db_sainomi");
 		}
 
-		// .17.cs:358
+		// PicBox_Click
 		private void SelectImagePane(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.SelectImagePane");
 		}
 
-		// .8.cs:69
+		// MakeExamDataReport
 		private void SetExamReportData(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.SetExamReportData");
 		}
 
-		// .16.Designer.cs:443
+		// LoadTables
 		private void SetupHistoryGrid()
 		{
 			throw new NotSupportedException("FormConsultHistory.SetupHistoryGrid");
 		}
 
-		// .16.Designer.cs:125
+		// OptionButton_CheckedChanged
 		private void ShowHistory(System.Collections.Generic.List<object> p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.ShowHistory");
 		}
 
-		// .9.cs:509: the urine exam's edit opens on its row of the pet's urine exams (mvm), with the
+		// wW: the urine exam's edit opens on its row of the pet's urine exams (mvm), with the
 		// dialog's constructor for a saved exam
 		private void T(int p0)
 		{
@@ -856,14 +856,14 @@ namespace EvviZo
 			}
 		}
 
-		// .6.cs:270, .6.cs:293, .6.cs:383
+		// frm_item_va_FormClosed, frm_selectday_va_FormClosed, DropDownVaccine_FormClosed
 		private void U(string p0)
 		{
 			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(mta, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
 			dialog.ShowDialog(this);
 		}
 
-		// .15.cs:112, 2.cs:532: the blood exam's certificate print setting for the record, as the other
+		// wvt, wuk: the blood exam's certificate print setting for the record, as the other
 		// exams' links open theirs (wQ, we)
 		private void u(int p0)
 		{
@@ -876,80 +876,80 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 		}
 
-		// .18.Designer.cs:612, .18.Designer.cs:625, .18.Designer.cs:645
+		// checkUpdateOrInsert,
 		private string updateESpecCommand(int p0, int p1, string p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.updateESpecCommand");
 		}
 
-		// .8.cs:596 (yf's copy OnWebBrowserElementClick): the blood exam's links go to its dispatcher wvt
+		// yf's copy OnWebBrowserElementClick: the blood exam's links go to its dispatcher wvt
 		private void UpdateImageJpgLoad(string p0, int p1, object p2)
 		{
 			wvt(p0, p1, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p2));
 		}
 
-		// .10.cs:703, .10.cs:708
+		// exportMemoMainLogic,
 		private void updateMemoState(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.updateMemoState");
 		}
 
-		// .18.Designer.cs:547
+		// UpdateVitalCommand
 		private string upDateSpecCommand(EvviZo.DataSet_Vital p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.upDateSpecCommand");
 		}
 
-		// .15.cs:615, .8.Designer.cs:626
+		// I, FilariaExamAdd_FormClosing
 		private bool v(string p0)
 		{
 			return a((string)global::g.kk.anqn(), p0);
 		}
 
-		// .17.cs:350
+		// PicBox_DoubleClick
 		private void View_Voice(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.View_Voice");
 		}
 
-		// .8.Designer.cs:714, .9.cs:404
+		// NekoExamEdit_Click, wF
 		private void W(System.Data.DataRow p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.W");
 		}
 
-		// .13.cs:172
+		// w3
 		private void w0(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.w0");
 		}
 
-		// .9.designer.cs:543
+		// SelectKensaDateTime
 		private void w1cc(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.w1cc");
 		}
 
-		// .15.cs:250: r's link is wvi's (.9.cs)
+		// r's link is wvi's
 		private void w5(int p0)
 		{
 			wG(p0);
 		}
 
-		// .15.cs:160: v's link is wva's (.9.cs)
+		// v's link is wva's
 		private void w6(int p0)
 		{
 			wx(p0);
 		}
 
-		// .8.Designer.cs:463, .8.Designer.cs:616: the rabies record's certificate print setting, as its
+		// KyokenAddEdit_FormClosing, KyokenShow_Click: the rabies record's certificate print setting, as its
 		// record's link opens it (wE)
 		private void wA(int p0)
 		{
 			vaccineCertificateSettingToolStripMenuItem2(p0);
 		}
 
-		// .15.cs:142, .8.Designer.cs:644, .9.cs:215
+		// v, FilariaExamAdd_FormClosing, wva
 		private void wa(int p0)
 		{
 			if (!global::w.e.CheckLicense(true))
@@ -971,49 +971,49 @@ namespace EvviZo
 			}
 		}
 
-		// .15.cs:220: H's link is wvg's (.9.cs)
+		// H's link is wvg's
 		private void wB(int p0)
 		{
 			wh(p0);
 		}
 
-		// .15.cs:376: d's link is createKyotuPrint's (.10.cs)
+		// d's link is createKyotuPrint's
 		private void wC(int p0)
 		{
 			exportMemoKyoken(p0);
 		}
 
-		// .15.cs:118: the blood exam's link (mxk) goes where the other exams' go (ww, wg, w7, w8)
+		// wvt: the blood exam's link (mxk) goes where the other exams' go (ww, wg, w7, w8)
 		private void wD(int p0)
 		{
 			wvk((string)global::g.kk.anqq(), p0);
 		}
 
-		// .15.cs:358: d's link is createKyotuPrint's (.10.cs)
+		// d's link is createKyotuPrint's
 		private void wE(int p0)
 		{
 			vaccineCertificateSettingToolStripMenuItem2(p0);
 		}
 
-		// .15.cs:370: d's link is createKyotuPrint's (.10.cs)
+		// d's link is createKyotuPrint's
 		private void wf(int p0)
 		{
 			exportConsultCertificateKyoken(p0);
 		}
 
-		// .15.cs:274: q's link is createVaccinePrint's (.10.cs)
+		// q's link is createVaccinePrint's
 		private void wH(int p0)
 		{
 			vaccineCertificateSettingToolStripMenuItem1(p0);
 		}
 
-		// .15.cs:316: K's link is createFilariaPrint's (.10.cs)
+		// K's link is createFilariaPrint's
 		private void wI(int p0)
 		{
 			exportConsultCertificateFilaria(p0);
 		}
 
-		// .15.cs:431: the SOAP's edit opens on its row of the day's SOAPs (myl, as wl finds it) and the
+		// y: the SOAP's edit opens on its row of the day's SOAPs (myl, as wl finds it) and the
 		// day is read again once it is saved, as the SOAP entry does
 		private void wi(int p0)
 		{
@@ -1032,7 +1032,7 @@ namespace EvviZo
 			}
 		}
 
-		// .10.cs:615, .10.cs:648: the pet's rabies records are read again (W, .16.cs), as the vaccines'
+		// vaccineCertificateSettingToolStripMenuItem2, exportConsultCertificateKyoken: the pet's rabies records are read again (W), as the vaccines'
 		// are (LoadVaccineHistory)
 		private void willShowKyotuData()
 		{
@@ -1040,31 +1040,31 @@ namespace EvviZo
 			ReadKarteTable(W);
 		}
 
-		// .10.cs:474: the pet's flea records are read again
+		// exportConsultCertificateNomi: the pet's flea records are read again
 		private void willShowNomiData()
 		{
 			LoadNomiHistory();
 		}
 
-		// .15.cs:304: K's link is createFilariaPrint's (.10.cs)
+		// K's link is createFilariaPrint's
 		private void wK(int p0)
 		{
 			filariaCertificateSettingToolStripMenuItem(p0);
 		}
 
-		// .15.cs:346: s's link is createNomiPrint's (.10.cs)
+		// s's link is createNomiPrint's
 		private void wk(int p0)
 		{
 			exportMemoNomi(p0);
 		}
 
-		// .15.cs:214: H's link is wvg's (.9.cs)
+		// H's link is wvg's
 		private void wL(int p0)
 		{
 			wW(p0);
 		}
 
-		// .15.cs:588: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
+		// t: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
 		private void wm(int p0)
 		{
 			if (!global::w.e.CheckLicense(true))
@@ -1081,140 +1081,140 @@ namespace EvviZo
 			EditConsultComment(p0);
 		}
 
-		// .15.cs:340: s's link is createNomiPrint's (.10.cs)
+		// s's link is createNomiPrint's
 		private void wn(int p0)
 		{
 			exportConsultCertificateNomi(p0);
 		}
 
-		// .15.cs:190: G's link is wvd's (.9.cs)
+		// G's link is wvd's
 		private void wO(int p0)
 		{
 			wb(p0);
 		}
 
-		// .15.cs:262
+		// z
 		private void wo(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wo");
 		}
 
-		// .17.cs:165, .17.cs:556
+		// DispImageGrid, Mode_Img_Change
 		private void WorksheetScrollLast()
 		{
 			throw new NotSupportedException("FormConsultHistory.WorksheetScrollLast");
 		}
 
-		// .15.cs:594: t's delete is wuz's (FormConsultHistory2)
+		// t's delete is wuz's (FormConsultHistory2)
 		private void wP(int p0)
 		{
 			l(p0);
 		}
 
-		// .15.cs:286: q's link is createVaccinePrint's (.10.cs)
+		// q's link is createVaccinePrint's
 		private void wp(int p0)
 		{
 			exportConsultCertificate(p0);
 		}
 
-		// .15.Designer.cs:24
+		// RunCommand
 		private void wpr()
 		{
 			throw new NotSupportedException("FormConsultHistory.wpr");
 		}
 
-		// .15.Designer.cs:26
+		// RunCommand
 		private void wpv()
 		{
 			throw new NotSupportedException("FormConsultHistory.wpv");
 		}
 
-		// .11.cs:364
+		// PrintKyokenCertificate
 		private void wpx()
 		{
 			throw new NotSupportedException("FormConsultHistory.wpx");
 		}
 
-		// .15.Designer.cs:28
+		// RunCommand
 		private void wpz()
 		{
 			throw new NotSupportedException("FormConsultHistory.wpz");
 		}
 
-		// .11.cs:226
+		// ShowVaccineCertificate
 		private int wq(EvviZo.DialogVaccineAddEdit p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// 2.cs:260
+		// EditVitalSign
 		private string wq(EvviZo.DataSet_Vital p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .12.cs:315
+		// a
 		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .14.Designer.cs:656
+		// a
 		private C1.C1Report.C1Report wq(string p0, System.Data.DataRow p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .3.cs:485
+		// SaveVital
 		private void wq(EvviZo.DataSet_Vital p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .9.cs:849
+		// nak
 		private string wq(System.Collections.Generic.List<int> p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// .9.cs:274, .9.cs:422, .9.cs:527, .9.cs:626: the memo of a record, as exportMemoMainLogic (.10.cs) puts it out for the same keys
+		// wx, wb, wh, wG: the memo of a record, as exportMemoMainLogic puts it out for the same keys
 		private void wq(string p0, string p1, int p2)
 		{
 			exportMemoMainLogic(p0, p1, p2);
 		}
 
-		// .9.cs:253: the pet's filaria exams are read again (x, .15.cs)
+		// w9: the pet's filaria exams are read again (x)
 		private void wqd()
 		{
 			ReadKarteTable(x);
 		}
 
-		// .15.Designer.cs:30
+		// RunCommand
 		private void wqg()
 		{
 			throw new NotSupportedException("FormConsultHistory.wqg");
 		}
 
-		// .9.cs:371, .9.cs:401: the pet's cat exams are read again (c, .15.cs)
+		// wc, wF: the pet's cat exams are read again (c)
 		private void wqi()
 		{
 			ReadKarteTable(c);
 		}
 
-		// .6.cs:126, .6.cs:165, .8.Designer.cs:632, .8.Designer.cs:677
+		// DialogConsultComment_FormClosing, FilariaExamAdd_FormClosing, NekoExamAdd_FormClosing
 		private void wqk()
 		{
-			// The day shown is read again, as the exam entries do after a save (.15.cs F).
+			// The day shown is read again, as the exam entries do after a save (F).
 			ShowConsultDay(wqv());
 		}
 
-		// .9.cs:508: the pet's urine exams are read again (gq, .15.cs)
+		// wW: the pet's urine exams are read again (gq)
 		private void wqo()
 		{
 			ReadKarteTable(gq);
 		}
 
-		// .9.cs:607: the pet's stool exams are read again (F, .15.cs)
+		// wv: the pet's stool exams are read again (F)
 		private void wqq()
 		{
 			ReadKarteTable(F);
@@ -1231,69 +1231,69 @@ namespace EvviZo
 			}
 		}
 
-		// .12.designer.cs:501, .6.cs:62, .8.Designer.cs:426, .8.Designer.cs:733
+		// yH, EditConsultComment, OpenNomiEdit, KensaEdit_Click
 		private string wqv()
 		{
 			return ekarteConsultDateLabel.Text;
 		}
 
-		// .7.Designer.cs:941
+		// wsg
 		private void wqw()
 		{
 			throw new NotSupportedException("FormConsultHistory.wqw");
 		}
 
-		// .15.cs:154: v's link is wva's (.9.cs)
+		// v's link is wva's
 		private void wR(int p0)
 		{
 			w9(p0);
 		}
 
-		// .9.designer.cs:209
+		// ReloadBloodExamHistory
 		private void wra()
 		{
 			throw new NotSupportedException("FormConsultHistory.wra");
 		}
 
-		// .6.cs:127
+		// DialogConsultComment_FormClosing
 		private void wru()
 		{
 			throw new NotSupportedException("FormConsultHistory.wru");
 		}
 
-		// .7.Designer.cs:918
+		// sE
 		private void wse()
 		{
 			throw new NotSupportedException("FormConsultHistory.wse");
 		}
 
-		// .8.Designer.cs:46, .9.cs:248 ... 621, 2.cs:205 ... 596: the karte is drawn again with the day
+		// VitalEdit_Click, w9 and its siblings, EditVitalSign and its siblings: the karte is drawn again with the day
 		// shown read again (wqk)
 		private void wsh()
 		{
 			wqk();
 		}
 
-		// .11.cs:232: the pet's vaccines are read again (LoadVaccineHistory), as the certificate's
+		// ShowVaccineCertificate: the pet's vaccines are read again (LoadVaccineHistory), as the certificate's
 		// setting reads them (vaccineCertificateSettingToolStripMenuItem1)
 		private void wsm()
 		{
 			LoadVaccineHistory();
 		}
 
-		// .15.Designer.cs:22
+		// RunCommand
 		private void wso()
 		{
 			throw new NotSupportedException("FormConsultHistory.wso");
 		}
 
-		// .15.cs:184: G's link is wvd's (.9.cs)
+		// G's link is wvd's
 		private void wT(int p0)
 		{
 			wF(p0);
 		}
 
-		// .12.cs:467, .12.cs:488
+		// p, wth
 		private void wtf()
 		{
 			// The attachment list starts again from no page.
@@ -1303,141 +1303,141 @@ namespace EvviZo
 			imageDataPageCountLabel.Text = "";
 		}
 
-		// .12.cs:466, .12.cs:487
+		// p, wth
 		private void wtj()
 		{
 			// A list still being read is stopped first.
 			StopLoadThread();
 		}
 
-		// .13.cs:117, .13.cs:147, .13.cs:154, .13.cs:162
+		// yn,
 		private void wtk()
 		{
 			throw new NotSupportedException("FormConsultHistory.wtk");
 		}
 
-		// .19.designer.cs:135
+		// Tab_SelectedIndexChanging
 		private void wtu()
 		{
 			throw new NotSupportedException("FormConsultHistory.wtu");
 		}
 
-		// .15.cs:244: r's link is wvi's (.9.cs)
+		// r's link is wvi's
 		private void wU(int p0)
 		{
 			wv(p0);
 		}
 
-		// .15.cs:548
+		// __n6b86b273ff34fce19d6b804e
 		private void wu(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wu");
 		}
 
-		// .21.designer.cs:758
+		// ќ.OnKensaDialogClosing
 		private bool wug(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wug");
 		}
 
-		// .9.designer.cs:289
+		// GetTypicalDispName
 		private string wuh(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wuh");
 		}
 
-		// .21.designer.cs:742: the blood exam entered is saved on its day with the insert .12.cs builds
+		// ќ.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert a(DialogKensaAddEdit, int) builds
 		private int wum(EvviZo.DialogKensaAddEdit p0)
 		{
 			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => a(p0, historyId));
 		}
 
-		// .12.cs:473
+		// p
 		private System.Collections.Generic.IEnumerable<object> wup(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wup");
 		}
 
-		// .9.cs:872
+		// a
 		private string wuu(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wuu");
 		}
 
-		// .16.cs:23, .6.cs:527, .6.cs:556
+		// __n4b227777d4dd1fc61c6f884f, frm_item_fila_FormClosed, frm_selectday_fi_FormClosed
 		private bool wuv(string p0)
 		{
 			return a((string)global::g.kk.anpv(), p0);
 		}
 
-		// .16.cs:57
+		// i
 		private bool wuw(string p0)
 		{
 			return a((string)global::g.kk.anpt(), p0);
 		}
 
-		// .13.cs:174
+		// w3
 		private void wV(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wV");
 		}
 
-		// .9.cs:233, .9.cs:385, .9.cs:492, .9.cs:591
+		// ww, wg, w7, w8
 		private void wvk(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvk");
 		}
 
-		// .9.cs:857
+		// nak
 		private string wvn(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvn");
 		}
 
-		// .14.cs:488, .9.cs:767: the vaccines' ids in the order getVvpCode (.10.cs) reads them
+		// BuildSteroidHtml, nak: the vaccines' ids in the order getVvpCode reads them
 		private System.Collections.Generic.List<int> wvw(System.Collections.Generic.List<int> p0)
 		{
 			return getVvpCode(p0);
 		}
 
-		// .13.cs:173
+		// w3
 		private void wvx(object p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvx");
 		}
 
-		// .14.cs:509, .9.cs:778: the heartworm records' ids in the order getPhpCode (.10.cs) reads them
+		// BuildSteroidHtml, nak: the heartworm records' ids in the order getPhpCode reads them
 		private System.Collections.Generic.List<int> wvy(System.Collections.Generic.List<int> p0)
 		{
 			return getPhpCode(p0);
 		}
 
-		// .21.designer.cs:748: the blood exam just saved gets its certificate's print setting (u), as
-		// the other exams' entries open theirs after saving (.8.Designer.cs wa, wc, wQ)
+		// ќ.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (u), as
+		// the other exams' entries open theirs after saving (wa, wc, wQ)
 		private void wwe(int p0, int p1)
 		{
 			u(p0);
 		}
 
-		// .15.cs:322: K's link is createFilariaPrint's (.10.cs)
+		// K's link is createFilariaPrint's
 		private void wY(int p0)
 		{
 			exportMemoFilaria(p0);
 		}
 
-		// .15.cs:292: q's link is createVaccinePrint's (.10.cs)
+		// q's link is createVaccinePrint's
 		private void wZ(int p0)
 		{
 			exportMemo_VaccineV2(p0);
 		}
 
-		// .14.cs:530, .9.cs:789: the flea records' ids in the order getPinCode (.10.cs) reads them
+		// BuildSteroidHtml, nak: the flea records' ids in the order getPinCode reads them
 		private System.Collections.Generic.List<int> x(System.Collections.Generic.List<int> p0)
 		{
 			return getPinCode(p0);
 		}
 
-		// .3.cs:210: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
+		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
 		private int x(string p0)
 		{
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
@@ -1447,7 +1447,7 @@ namespace EvviZo
 			}
 		}
 
-		// .7.cs:327, .7.cs:629, .7.cs:636, .7.cs:641
+		// KyokenGrid_OwnerDrawCell, ExamGrid_OwnerDrawCell,
 		/// <summary>
 		/// Draws a grid cell as a push button carrying the cell's text (the edit/exam columns of the
 		/// kyoken and exam grids).

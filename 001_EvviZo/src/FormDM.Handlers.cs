@@ -210,13 +210,13 @@ namespace EvviZo
 			option.CheckedChanged += (s, e) => Array.ForEach(controls, c => c.Enabled = option.Checked);
 		}
 
-		// .7.Designer.cs:103 (Load): the screen opens on the choice of DM.
+		// tJ (Load): the screen opens on the choice of DM.
 		private void wyz()
 		{
 			_c1tab_main.SelectedIndex = 0;
 		}
 
-		// .7.Designer.cs:57 (Activated): the lists saved by the searches are read again, and the names of the lists
+		// FormDM (Activated): the lists saved by the searches are read again, and the names of the lists
 		// registered as DM 1-5 shown on their buttons, pick-up and registration choices.
 		private void t3(object sender, EventArgs e)
 		{
@@ -231,13 +231,13 @@ namespace EvviZo
 			}
 		}
 
-		// .7.Designer.cs:59 (Shown)
+		// FormDM (Shown)
 		private void tV(object sender, EventArgs e)
 		{
 			_btn_dummy.Focus();
 		}
 
-		// .7.Designer.cs:179 (before FormHiding is raised): a calendar still open closes, and the screen is back on the
+		// zR (before FormHiding is raised): a calendar still open closes, and the screen is back on the
 		// choice of DM when it opens again.
 		private void bn()
 		{
@@ -248,7 +248,7 @@ namespace EvviZo
 			_c1tab_main.SelectedIndex = 0;
 		}
 
-		// .7.Designer.cs:711,716 (EX, EN): every target on the list sent, or none.
+		// EX, EN: every target on the list sent, or none.
 		private void z(bool p0)
 		{
 			for (int row = _c1fg_searchlist.Rows.Fixed; row < _c1fg_searchlist.Rows.Count; row++)
@@ -257,7 +257,7 @@ namespace EvviZo
 			}
 		}
 
-		// .7.Designer.cs:40 (the pet states of the list): 全て stays checked only while every state is.
+		// ww (the pet states of the list): 全て stays checked only while every state is.
 		private void EE(object sender, EventArgs e)
 		{
 			_cbx_list_pet_all.Checked = _cbx_list_pet_alive.Checked && _cbx_list_pet_dead.Checked && _cbx_list_pet_lost.Checked && _cbx_list_pet_adopt.Checked;
@@ -482,7 +482,7 @@ namespace EvviZo
 			}
 		}
 
-		// .5.cs:415 (ShowSelectedKinds): the label of the vaccines chosen.
+		// ShowSelectedKinds: the label of the vaccines chosen.
 		private Control vnn
 		{
 			get { return _lbl_vac_medic; }

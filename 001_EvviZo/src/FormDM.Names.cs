@@ -9,7 +9,7 @@ using C1.Win.C1FlexGrid;
 namespace EvviZo
 {
 	/// <summary>
-	/// The logic pieces of this class (FormDM.4, .5, .7.Designer, .8.Designer) name the fields of FormDM.Designer.cs by their short
+	/// The logic pieces of this class name the fields of FormDM.Designer.cs by their short
 	/// names, in declaration order from components (nuh), skipping "off" and "out"; these properties join the two. oup, the
 	/// scratch box FormCalendar fills (passed by ref), is a field of its own.
 	/// </summary>

@@ -148,7 +148,7 @@ namespace EvviZo
 			K(false);
 		}
 
-		// .3.Designer.cs:28, .4.Designer.cs:620, rhd: the sheet of the page shown is read again.
+		// prcTxbYyyyMm_TextChanged, rhd: the sheet of the page shown is read again.
 		private void K(bool p0)
 		{
 			changeTab(catab_daymonthyear.SelectedIndex);
@@ -200,7 +200,7 @@ namespace EvviZo
 			loadSalesTable(c1fg_sales_byyear_total.Name, first.ToString("yyyy/MM/dd"), first.AddMonths(12).AddDays(-1).ToString("yyyy/MM/dd"));
 		}
 
-		// setupByDispType (.3.Designer.cs:324-357): the graph of one kind is drawn from the year's sales, which are
+		// setupByDispType: the graph of one kind is drawn from the year's sales, which are
 		// read first (changeTab 2).
 		private void rey(int index)
 		{
@@ -232,7 +232,7 @@ namespace EvviZo
 			changeTab(2);
 		}
 
-		// .6.Designer.cs:220 (SetCalendar): when a day is picked in the calendar the sheet is read again.
+		// FormSpreadsheetAccessors.SetCalendar: when a day is picked in the calendar the sheet is read again.
 		private void O(object sender, FormClosingEventArgs e)
 		{
 			K(false);

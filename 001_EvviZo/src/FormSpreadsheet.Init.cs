@@ -5,7 +5,7 @@ namespace EvviZo
 {
 	// Sales spreadsheet screen (mode 8): the designer part for the controls declared in FormSpreadsheet.cs, and the
 	// members MDIParentStart uses (constructor, FormHiding). The constructor and FormHiding are those of
-	// FormSpreadsheet.2.cs, Dispose that of FormSpreadsheet.Designer.cs, pieces the build leaves out (EvviZo.csproj).
+	// a piece the build leaves out, Dispose that of FormSpreadsheet.Designer.cs, also left out (EvviZo.csproj).
 	public partial class FormSpreadsheet
 	{
 		public event FormSpreadsheet.FormHidingEventHandler FormHiding

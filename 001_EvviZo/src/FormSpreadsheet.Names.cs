@@ -1,7 +1,7 @@
 namespace EvviZo;
 
 /// <summary>
-/// The other pieces of this class (FormSpreadsheet.3-.6, .aspx) name the fields of FormSpreadsheet.cs by their short
+/// The other pieces of this class name the fields of FormSpreadsheet.cs by their short
 /// names, in declaration order from StylePanelBack (raa) to builder (rdd); these properties join the two.
 /// </summary>
 public partial class FormSpreadsheet

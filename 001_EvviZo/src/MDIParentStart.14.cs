@@ -6,7 +6,7 @@ using Microsoft.VisualBasic;
 
 namespace EvviZo
 {
-	// The names MDIParentStart.2.cs and MDIParentStart.4.Designer.cs give their query parts, connections,
+	// The names the other pieces of MDIParentStart give their query parts, connections,
 	// licence state and the INI reader.
 	public partial class MDIParentStart
 	{

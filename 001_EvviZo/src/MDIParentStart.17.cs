@@ -23,7 +23,7 @@ namespace EvviZo
 			visit_days_kind = kind;
 		}
 
-		// The pet, visitor and spec the account screen opens (FormAccount.9.cs: Accessors.SetPetId copies them after
+		// The pet, visitor and spec the account screen opens (FormAccount.Accessors.SetPetId copies them after
 		// SetAbPetId). The lookup of a karte number has no statement in the code: it throws NotSupportedException.
 		internal static int ab_pet_id;
 		internal static int ab_visitor_id;

@@ -3,7 +3,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace EvviZo
 {
 	/// <summary>
-	/// The readable names FormConsultHistory.8 reads (its own resource table).
+	/// The readable names FormConsultHistory's karte page (MakeExamDataReport, BindEntireImage …) reads (its own resource table).
 	/// </summary>
 	internal static class SQL
 	{

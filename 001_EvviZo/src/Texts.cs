@@ -3,7 +3,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace EvviZo
 {
 	/// <summary>
-	/// The readable names FormConsultHistory.16.Designer reads (its own resource table).
+	/// The readable names FormConsultHistory's table loads (LoadAttachmentList, CheckRequestState …) read (its own resource table).
 	/// </summary>
 	internal static class Texts
 	{

@@ -12,20 +12,20 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// .cs:2054 (the constructor's designer call)
+		// UserCtrlEkarteAccount (the constructor's designer call)
 		private void xkz()
 		{
 			InitializeComponent();
 		}
 
-		// .cs:2076 (LoadData): the karte's number and the pet's name, which the copy and the last spec hand on.
+		// LoadData: the karte's number and the pet's name, which the copy and the last spec hand on.
 		private void xlj()
 		{
 			this.lbl_karte_no.Text = this._karteNo;
 			this.lbl_pet_name.Text = this._settings.c;
 		}
 
-		// .cs:2077 (LoadData): the fee and set lists as list grids (SetupSimpleGrid); each category button holds its
+		// LoadData: the fee and set lists as list grids (SetupSimpleGrid); each category button holds its
 		// category's number, which its MouseClick reads (as FormAccount's category buttons do).
 		private void xlb()
 		{
@@ -38,7 +38,7 @@ namespace EvviZo
 			}
 		}
 
-		// .cs:2078 (LoadData): the spec sets.
+		// LoadData: the spec sets.
 		private void xlh()
 		{
 			ShowSets(this.c1fg_specset);
@@ -64,7 +64,7 @@ namespace EvviZo
 			ShowRows(grid, sets.Select(), sets);
 		}
 
-		// .cs:2079 (LoadData): a stored spec's row (the lock and permission checks read it) and its diagnoses and onset
+		// LoadData: a stored spec's row (the lock and permission checks read it) and its diagnoses and onset
 		// dates in their boxes.
 		private void xll()
 		{
@@ -83,7 +83,7 @@ namespace EvviZo
 			this.tbx_onsetdate2_pf.Text = Conversions.ToString(this._specRow["onset_date2"]);
 		}
 
-		// .cs:2080 (LoadData): a stored spec's details, in their pairs of rows (SetupDetailGrid).
+		// LoadData: a stored spec's details, in their pairs of rows (SetupDetailGrid).
 		private void xlc()
 		{
 			if (this._specId == -1)
@@ -95,57 +95,57 @@ namespace EvviZo
 			this.SetupDetailGrid(this.c1fg_spec_detail);
 		}
 
-		// .cs:2086,2230 (LoadData, the fee display type chosen) and the display type's radios: the fees picked shown again.
+		// btn_ryokin_disp_type_Click (LoadData, the fee display type chosen) and the display type's radios: the fees picked shown again.
 		private void Z()
 		{
 			this.a(this._pickedRows);
 		}
 
-		// .cs:2292,2404 (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
+		// dbtn_consult_category_MouseClick, SelectRyokinBySort (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
 		// order (as FormAccount's fee list shows them).
 		private void a(DataRow[] rows)
 		{
 			ShowRows(this.c1fg_contents, rows, this._ryokinTable);
 		}
 
-		// .cs:1292 (the details' KeyDownEdit): the keys are checked by KeyPressEdit; nothing shows more to do here (the
+		// c1fg_spec_detail (the details' KeyDownEdit): the keys are checked by KeyPressEdit; nothing shows more to do here (the
 		// account dialog's twin is empty too).
 		private void a(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
 		{
 		}
 
-		// .cs:2246 (the category's item drop-down closed): the fees of the item chosen (-1: closed without a choice).
+		// frm_item (the category's item drop-down closed): the fees of the item chosen (-1: closed without a choice).
 		private void a(object sender, FormClosedEventArgs e)
 		{
 			this.SelectRyokinBySort(this._selectedCategory, Conversions.ToInteger(this.frm_item.ret));
 		}
 
-		// .cs:2777 (btn_del_all, once confirmed): every detail gone.
+		// btn_del_all_Click (btn_del_all, once confirmed): every detail gone.
 		private void hT()
 		{
 			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .cs:3216 (the fee list's tool tip Popup): shown only over a fee, as the tool tips of the lists elsewhere.
+		// CreateContentsTooltip (the fee list's tool tip Popup): shown only over a fee, as the tool tips of the lists elsewhere.
 		private void sgk(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			e.Cancel = this.c1fg_contents.MouseRow < this.c1fg_contents.Rows.Fixed;
 		}
 
-		// .cs:3232 (the details' tool tip Popup)
+		// CreateDetailTooltip (the details' tool tip Popup)
 		private void sgl(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			e.Cancel = this.c1fg_spec_detail.MouseRow < this.c1fg_spec_detail.Rows.Fixed;
 		}
 
-		// .cs:3285,3294 (the sort button, and the column sort cancelled): the details in the order of their group, each
+		// btn_sort_spec_detail_Click, c1fg_spec_detail_BeforeSort (the sort button, and the column sort cancelled): the details in the order of their group, each
 		// detail kept with its note row.
 		private void I()
 		{
 			SortDetailPairs(this.c1fg_spec_detail, "spec_gr_flg");
 		}
 
-		// DialogEkarteTreatAndPs.cs:970 (the treatment's item list adds a set; the set list's double-click too): the set's
+		// DialogEkarteTreatAndPs.AddSpec (the treatment's item list adds a set; the set list's double-click too): the set's
 		// fees after the details, once the spec's lock is taken; false when the set holds none.
 		internal bool b(int set_id, string pet_id)
 		{
@@ -163,7 +163,7 @@ namespace EvviZo
 			return true;
 		}
 
-		// DialogEkarteTreatAndPs.cs:1112 (saves the account with the treatment): what a spec and its details write (the
+		// DialogEkarteTreatAndPs.SaveAccount (saves the account with the treatment): what a spec and its details write (the
 		// columns and statements of TBL_SPEC and TBL_SPEC_DETAIL) no piece shows; FormAccount's own save (SaveAccount)
 		// is left the same way. The treatment dialog's OK shows the failure and commits nothing.
 		internal void sge(SqlCommand sql_cmd, string now_str)
@@ -171,13 +171,13 @@ namespace EvviZo
 			throw new NotSupportedException("UserCtrlEkarteAccount.sge");
 		}
 
-		// DialogEkarteTreatAndPs.cs:230 (may the treatment be saved with the account): the spec's lock, as before any edit.
+		// DialogEkarteTreatAndPs.btn_ok_Click (may the treatment be saved with the account): the spec's lock, as before any edit.
 		internal bool xld()
 		{
 			return this.CanEditSpec();
 		}
 
-		// DialogEkarteTreatAndPs.cs:232 (the account's input before it is saved): an account with no detail is refused
+		// DialogEkarteTreatAndPs.btn_ok_Click (the account's input before it is saved): an account with no detail is refused
 		// with the message of FormAccount's and the sales entry's registration (CheckDetailCount, ValidateHasItems).
 		internal bool sgi()
 		{
@@ -189,7 +189,7 @@ namespace EvviZo
 			return false;
 		}
 
-		// DialogEkarteTreatAndPs.cs:975 (the treatment's item list adds a fee item with its count): the fee of the code
+		// DialogEkarteTreatAndPs.AddSpec (the treatment's item list adds a fee item with its count): the fee of the code
 		// after the details with the count as its quantity (visit_flg), once the spec's lock is taken; false when no fee
 		// has the code.
 		internal bool a(string code, string pet_id, int count)

@@ -1,7 +1,7 @@
 namespace EvviZo
 {
 	/// <summary>
-	/// The user the estimate screen is opened for (DialogEstimate's constructor); DialogEstimate.cs:2948 reads its
+	/// The user the estimate screen is opened for (DialogEstimate's constructor); DialogEstimate.fnk_totalRyokin reads its
 	/// entrusted-business number.
 	/// </summary>
 	internal class UserInfo

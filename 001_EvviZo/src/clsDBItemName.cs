@@ -3,7 +3,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace EvviZo
 {
 	/// <summary>
-	/// The readable names FormConsultHistory.4 reads (its own resource table).
+	/// The readable names FormConsultHistory.makeLinedHtml reads (its own resource table).
 	/// </summary>
 	internal static class clsDBItemName
 	{

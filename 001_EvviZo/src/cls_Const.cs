@@ -3,7 +3,7 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// The constants of the accounting print and log code (FormAccount.8.cs): printer setting section, path and
+	/// The constants of the accounting print and log code: printer setting section, path and
 	/// file name parts, date formats, log markers. The readable ones are written from their callers (the log E
 	/// writes: the Log folder, a file named by the time, its date line and end mark); the short generated names
 	/// (pl, w4, s, cl, yv) are hidden text and refuse.

@@ -1,7 +1,7 @@
 namespace EvviZo
 {
 	/// <summary>
-	/// Insurance rule codes of the accounting screen (FormAccount.8.cs:558-571): the calculation method and the
+	/// Insurance rule codes of the accounting screen (FormAccount.D): the calculation method and the
 	/// plan code heads of the two benefit-based rules.
 	/// </summary>
 	internal static class cls_Ins

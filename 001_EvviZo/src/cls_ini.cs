@@ -3,7 +3,7 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// The saved print settings the accounting print reads (FormAccount.8.cs:401-405). The value names are
+	/// The saved print settings the accounting print reads (FormAccount.F). The value names are
 	/// those of w.ac; the reader throws NotSupportedException.
 	/// </summary>
 	internal static class cls_ini

@@ -1,7 +1,7 @@
 namespace EvviZo
 {
 	/// <summary>
-	/// The bill record get_report (FormAccount.8.cs:355) takes; no code reads its members.
+	/// The bill record get_report (FormAccount) takes; no code reads its members.
 	/// </summary>
 	internal static class cls_seikyu_select_sql
 	{

@@ -21,19 +21,19 @@ namespace EvviZo
 			tbx.Font = new Font(tbx.Font.FontFamily, size, tbx.Font.Style);
 		}
 
-		// UserCtrlEkarteItemList.cs:1012 (the box shown where the grid was clicked)
+		// UserCtrlEkarteItemList.OnDblClicked (the box shown where the grid was clicked)
 		internal static void Handle(TextBox tbx, Point location)
 		{
 			modCaret.ShowCaret(tbx, location);
 		}
 
-		// UserCtrlEkarteItemList.cs:948,1023
+		// UserCtrlEkarteItemList.OnItemGridLeaved, UserCtrlEkarteItemList.OnLeaved
 		internal static void UNHandle(TextBox tbx)
 		{
 			modCaret.DestroyCaret(tbx);
 		}
 
-		// UserCtrlEkarteItemList.cs:1047 (where the grid was clicked)
+		// UserCtrlEkarteItemList.C1DockingTab1_Leave (where the grid was clicked)
 		internal static Point GetLocation()
 		{
 			return modCaret.GetCaretPos();

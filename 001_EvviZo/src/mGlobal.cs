@@ -3,7 +3,7 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// The login state and the terminal name/ID the sales export writes into its file header (FormSpreadsheet.4.cs:57-180).
+	/// The login state and the terminal name/ID the sales export writes into its file header (FormSpreadsheet.out_syna).
 	/// They throw NotSupportedException.
 	/// </summary>
 	internal static class mGlobal

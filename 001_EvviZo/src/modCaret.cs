@@ -14,20 +14,20 @@ namespace EvviZo
 			tbx.SelectionLength = length;
 		}
 
-		// DialogEkarteMedicalMemo.cs:418,436
+		// DialogEkarteMedicalMemo.Grid_Enter, DialogEkarteMedicalMemo.Tab_Enter
 		internal static void DestroyCaret(TextBox tbx)
 		{
 			tbx.HideSelection = true;
 		}
 
-		// DialogEkarteMedicalMemo.cs:427
+		// DialogEkarteMedicalMemo.Grid_Leave
 		internal static void ShowCaret(TextBox tbx, Point position)
 		{
 			tbx.HideSelection = false;
 			tbx.SelectionStart = System.Math.Max(0, tbx.GetCharIndexFromPosition(position));
 		}
 
-		// DialogEkarteMedicalMemo.cs:454
+		// DialogEkarteMedicalMemo.TextBox_Validating
 		// The caret of the text box that has the focus, in the box's own coordinates.
 		internal static Point GetCaretPos()
 		{

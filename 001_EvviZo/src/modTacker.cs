@@ -3,7 +3,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace EvviZo
 {
 	/// <summary>
-	/// The readable names FormConsultHistory.17 reads (its own resource table).
+	/// The readable names FormConsultHistory's image list (DispImageGrid, SaveFileAs …) reads (its own resource table).
 	/// </summary>
 	internal static class modTacker
 	{

@@ -45,7 +45,7 @@ Partial Public Class FormMain
 #Region " テーブルメンテナンス "
 
     ' TableMainte_Basic runs these six steps on the shared command; each leaves the tables as they are.
-    ' The second one is named TableMainte_w: a member w would hide the namespace W that FormMain.2.vb names.
+    ' The second one is named TableMainte_w: a member w would hide the namespace W that FormMain's other pieces name.
     Private Sub M(ByVal cm As SqlClient.SqlCommand)
     End Sub
 

@@ -1,5 +1,5 @@
 // Stand-in for Newtone.ImageKit (commercial imaging control): Newtone.ImageKit.Win.ImageKit.
-// Written from EvviZo's callers (DialogEkarteSchemaAddEdit, FormConsultHistory.16/.18): a picture
+// Written from EvviZo's callers (DialogEkarteSchemaAddEdit, FormConsultHistory.GetImage and its siblings): a picture
 // box that shows Image, raises the usual mouse, drag and key events, and through Edit loads an
 // annotation file and draws its objects into the image.
 using System.Windows.Forms;

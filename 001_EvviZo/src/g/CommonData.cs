@@ -1,8 +1,8 @@
 namespace g
 {
     /// <summary>
-    /// The headings of the elapsed-days sheet of FormSpreadsheet.3.cs (using static g.CommonData), left to right.
-    /// PageMax: the most rows the by-day sheet shows (FormSpreadsheet.DispDataCountByDay), the grid row limit the spreadsheet sets (FormSpreadsheet.2.cs, MaxRowCount).
+    /// The headings of the elapsed-days sheet of FormSpreadsheet.SetRowsNum (using static g.CommonData), left to right.
+    /// PageMax: the most rows the by-day sheet shows (FormSpreadsheet.DispDataCountByDay), the grid row limit the spreadsheet sets (MaxRowCount).
     /// </summary>
     internal static class CommonData
     {

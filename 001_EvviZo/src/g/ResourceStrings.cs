@@ -1,9 +1,9 @@
 namespace g
 {
     /// <summary>
-    /// The hidden-string table under the name FormSpreadsheet.6.Designer.cs gives it (global::g.ResourceStrings):
+    /// The hidden-string table under the name FormSpreadsheet.ExportExcel gives it (global::g.ResourceStrings):
     /// the same table as kk (elsewhere the alias ResourceStrings = g.kk), its accessors typed string as that
-    /// piece uses them.
+    /// method uses them.
     /// </summary>
     internal static class ResourceStrings
     {

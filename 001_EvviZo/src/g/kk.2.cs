@@ -26516,7 +26516,7 @@ namespace g
             return ((System.Text.Encoding)trx).GetString((byte[])trw, 747652, 32);
         }
 
-        // The Shift_JIS code page the spreadsheet's export files are written in (FormSpreadsheet.4.cs).
+        // The Shift_JIS code page the spreadsheet's export files are written in.
         internal static string CPCODE_SJIS
         {
             get { return "shift_jis"; }

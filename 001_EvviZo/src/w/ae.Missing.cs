@@ -5,277 +5,277 @@ namespace w
 		// Members the pieces call that no piece of the class holds; each names its callers and throws
 		// NotSupportedException with its name, as EvviZo's FormConsultHistory.Missing.cs does.
 
-		// ae.cs:471 (Shown)
+		// ae (Shown)
 		private void vV(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.vV");
 		}
 
-		// ae.cs:472 (Load)
+		// ae (Load)
 		private void vJ(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.vJ");
 		}
 
-		// ae.cs:192
+		// unx
 		private void vR(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.vR");
 		}
 
-		// ae.cs:337
+		// X
 		private void vC(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.vC");
 		}
 
-		// ae.cs:383
+		// N
 		private void c8(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.c8");
 		}
 
-		// ae.cs:404 (Paint)
+		// A (Paint)
 		private void q(object sender, System.Windows.Forms.PaintEventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.q");
 		}
 
-		// ae.cs:406
+		// A
 		private void Wa(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.Wa");
 		}
 
-		// ae.cs:427
+		// j
 		private void G7(object sender, System.EventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.G7");
 		}
 
-		// ae.cs:455 (the picture box w's MouseClick; the piece names the handler D, which the panel D already names)
+		// the picture box w's MouseClick; the piece names the handler D, which the panel D already names
 		private void w_MouseClick(object sender, System.Windows.Forms.MouseEventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.w_MouseClick");
 		}
 
-		// ae.2.cs:106 (tool tip Popup)
+		// setSuperToolTip (tool tip Popup)
 		private void hzh(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.hzh");
 		}
 
-		// ae.2.cs:120 (tool tip Popup)
+		// setSuperToolTip2 (tool tip Popup)
 		private void hzi(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.hzi");
 		}
 
-		// ae.Designer.cs:292 (the item drop-down's FormClosed)
+		// CategoryButton_MouseDown (the item drop-down's FormClosed)
 		private void a(object sender, System.Windows.Forms.FormClosedEventArgs e)
 		{
 			throw new System.NotSupportedException("w.ae.a");
 		}
 
-		// ae.cs:673 (xU: reload)
+		// xU: reload
 		private void wiy()
 		{
 			throw new System.NotSupportedException("w.ae.wiy");
 		}
 
-		// ae.cs:674
+		// xU
 		private void wjd()
 		{
 			throw new System.NotSupportedException("w.ae.wjd");
 		}
 
-		// ae.cs:675
+		// xU
 		private void wja()
 		{
 			throw new System.NotSupportedException("w.ae.wja");
 		}
 
-		// ae.cs:904 (in-tax share)
+		// a (in-tax share)
 		private int a(decimal percent)
 		{
 			throw new System.NotSupportedException("w.ae.a");
 		}
 
-		// ae.cs:909 (out-tax share; the piece names it w, which the picture box w already names)
+		// a (out-tax share; the piece names it w, which the picture box w already names)
 		private int CalcOutTaxShare(decimal percent)
 		{
 			throw new System.NotSupportedException("w.ae.CalcOutTaxShare");
 		}
 
-		// ae.cs:918
+		// a
 		private int hze(decimal percent)
 		{
 			throw new System.NotSupportedException("w.ae.hze");
 		}
 
-		// ae.cs:923
+		// a
 		private int x(decimal percent)
 		{
 			throw new System.NotSupportedException("w.ae.x");
 		}
 
-		// ae.2.cs:225,487,567 (the number a cell holds)
+		// FBPK_onkurigomeGrid_OwnerDrawCell, validCheckWithMojisu, isvalidJyougenFusi (the number a cell holds)
 		private int hze(string text)
 		{
 			throw new System.NotSupportedException("w.ae.hze");
 		}
 
-		// ae.2.cs:175,531
+		// FBPK_integratedSpecOrderDetailGrid_SortColumn, FBPK_onkurigomeGrid_CellChanged
 		private void I()
 		{
 			throw new System.NotSupportedException("w.ae.I");
 		}
 
-		// ae.2.cs:263
+		// FBPK_onkurigomeGrid_OwnerDrawCell
 		private void S(string message)
 		{
 			throw new System.NotSupportedException("w.ae.S");
 		}
 
-		// ae.2.cs:271
+		// FBPK_onkurigomeGrid_OwnerDrawCell
 		private void cQ()
 		{
 			throw new System.NotSupportedException("w.ae.cQ");
 		}
 
-		// ae.2.Designer.cs:147
+		// UpdateCustomerBalance
 		private decimal wjm()
 		{
 			throw new System.NotSupportedException("w.ae.wjm");
 		}
 
-		// ae.2.Designer.cs:298, ae.3.cs:363
+		// InsCalcResult_MouseClick, ValidateAmounts
 		private int wjb()
 		{
 			throw new System.NotSupportedException("w.ae.wjb");
 		}
 
-		// ae.3.cs:375
+		// ValidateAmounts
 		private int wjc()
 		{
 			throw new System.NotSupportedException("w.ae.wjc");
 		}
 
-		// ae.2.Designer.cs:135,284
+		// Recalculate_Handler, PayMethod_Click
 		private void xZ()
 		{
 			throw new System.NotSupportedException("w.ae.xZ");
 		}
 
-		// ae.2.Designer.cs:136,285
+		// Recalculate_Handler, PayMethod_Click
 		private void xI()
 		{
 			throw new System.NotSupportedException("w.ae.xI");
 		}
 
-		// ae.3.cs:199
+		// InsuranceDateTextBox_Leave
 		private void cw()
 		{
 			throw new System.NotSupportedException("w.ae.cw");
 		}
 
-		// ae.3.cs:270
+		// RegisterButton_Click
 		private void xo()
 		{
 			throw new System.NotSupportedException("w.ae.xo");
 		}
 
-		// ae.3.cs:271
+		// RegisterButton_Click
 		private void xp()
 		{
 			throw new System.NotSupportedException("w.ae.xp");
 		}
 
-		// ae.3.cs:272
+		// RegisterButton_Click
 		private void b(ref string message)
 		{
 			throw new System.NotSupportedException("w.ae.b");
 		}
 
-		// ae.3.cs:320
+		// RegisterButton_Click
 		private void wji()
 		{
 			throw new System.NotSupportedException("w.ae.wji");
 		}
 
-		// ae.3.cs:326
+		// RegisterButton_Click
 		private void cx()
 		{
 			throw new System.NotSupportedException("w.ae.cx");
 		}
 
-		// ae.3.cs:332
+		// RegisterButton_Click
 		private void cc()
 		{
 			throw new System.NotSupportedException("w.ae.cc");
 		}
 
-		// ae.3.cs:344
+		// ValidateHasItems
 		private int wjg()
 		{
 			throw new System.NotSupportedException("w.ae.wjg");
 		}
 
-		// ae.3.cs:415
+		// Reload
 		private void cF()
 		{
 			throw new System.NotSupportedException("w.ae.cF");
 		}
 
-		// ae.3.cs:445 (the slip insert)
+		// SaveSales (the slip insert)
 		private string a(System.DateTime saleTime)
 		{
 			throw new System.NotSupportedException("w.ae.a");
 		}
 
-		// ae.3.cs:455 (a detail insert)
+		// SaveSales (a detail insert)
 		private string a(int slipId, System.Data.DataRow itemRow, System.DateTime saleTime)
 		{
 			throw new System.NotSupportedException("w.ae.a");
 		}
 
-		// ae.3.cs:481
+		// SaveSales
 		private void a(System.Data.SqlClient.SqlCommand command)
 		{
 			throw new System.NotSupportedException("w.ae.a");
 		}
 
-		// ae.3.cs:507 (the error log)
+		// SaveSales (the error log)
 		private void E(string text)
 		{
 			throw new System.NotSupportedException("w.ae.E");
 		}
 
-		// ae.Designer.cs:18,54,93,117
+		// CalcInsPaymentExTax, CalcInsPaymentInTax, CalcDeductedPaymentExTax, CalcDeductedPaymentInTax
 		private decimal wiv()
 		{
 			throw new System.NotSupportedException("w.ae.wiv");
 		}
 
-		// ae.Designer.cs:150
+		// CalcTaxAmount
 		private decimal wiu()
 		{
 			throw new System.NotSupportedException("w.ae.wiu");
 		}
 
-		// ae.Designer.cs:156
+		// CalcTaxAmount
 		private decimal wjl()
 		{
 			throw new System.NotSupportedException("w.ae.wjl");
 		}
 
-		// ae.Designer.cs:298,388
+		// CategoryButton_MouseDown, SelectRyokinByBranch
 		private void a(System.Data.DataRow[] rows)
 		{
 			throw new System.NotSupportedException("w.ae.a");
 		}
 
-		// ae.Designer.cs:504
+		// btnDispType_Click
 		private void Z()
 		{
 			throw new System.NotSupportedException("w.ae.Z");

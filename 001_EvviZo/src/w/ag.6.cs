@@ -5,7 +5,7 @@ namespace w
 {
     internal static partial class ag
     {
-        // ag.ё: the names ag's members call, joined to the bodies ag.4.cs holds under readable
+        // ag.ё: the names ag's members call, joined to the bodies ag holds under readable
         // names (same order and types).
         internal partial class ё
         {

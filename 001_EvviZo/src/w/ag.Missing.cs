@@ -18,7 +18,7 @@ namespace w
 			throw new System.NotSupportedException("w.ag.a(string)");
 		}
 
-		// Master loads of FormAccount.LoadMasterData (FormAccount.4.cs:1171-1192) and w.ae.xU (w/ae.cs:677-686).
+		// Master loads of FormAccount.LoadMasterData and w.ae.xU.
 		internal static void rsz()
 		{
 			throw new System.NotSupportedException("w.ag.rsz");
@@ -49,13 +49,13 @@ namespace w
 			throw new System.NotSupportedException("w.ag.W");
 		}
 
-		// FormAccount.7.Designer.cs:390 (a setting checked with xjs)
+		// FormAccount.wnf (a setting checked with xjs)
 		internal static bool xka()
 		{
 			throw new System.NotSupportedException("w.ag.xka");
 		}
 
-		// The texts of the accounting print and the journal tool launch (FormAccount.8.cs, which names w.ag
+		// The texts of the accounting print and the journal tool launch (which names w.ag
 		// cls_Glb); those of the insurance calculation's message are written.
 		internal static string const_Landscape { get { throw new System.NotSupportedException("w.ag.const_Landscape"); } }
 		internal static string const_Color { get { throw new System.NotSupportedException("w.ag.const_Color"); } }
@@ -65,7 +65,7 @@ namespace w
 		internal static string const_RenewaSsLogFolderGenArea { get { throw new System.NotSupportedException("w.ag.const_RenewaSsLogFolderGenArea"); } }
 		internal static string const_RenewaSsInsert { get { throw new System.NotSupportedException("w.ag.const_RenewaSsInsert"); } }
 		internal static string const_RenewaSsSousin { get { throw new System.NotSupportedException("w.ag.const_RenewaSsSousin"); } }
-		// FormAccount.8.cs:587: the head of the message when the insurance calculation result cannot be shown.
+		// FormAccount.D: the head of the message when the insurance calculation result cannot be shown.
 		internal static string const_RenewaSsInsCutsol { get { return "保険の計算結果を表示できません。"; } }
 		internal static string const_RenewaSsErrOsErrorRenewaHimoto { get { throw new System.NotSupportedException("w.ag.const_RenewaSsErrOsErrorRenewaHimoto"); } }
 		internal static string const_RenewaAaaBbbMakeNuri { get { throw new System.NotSupportedException("w.ag.const_RenewaAaaBbbMakeNuri"); } }
@@ -73,35 +73,35 @@ namespace w
 		internal static string const_Shiwake7Exe { get { throw new System.NotSupportedException("w.ag.const_Shiwake7Exe"); } }
 		internal static string const_Shiwake7ParamConn { get { throw new System.NotSupportedException("w.ag.const_Shiwake7ParamConn"); } }
 
-		// w/ae.2.cs:28 (the special order view the sales entry reads)
+		// ae.setKyakutyakunKubun (the special order view the sales entry reads)
 		internal static string SPECIAL_ORDER_VIEW { get { throw new System.NotSupportedException("w.ag.SPECIAL_ORDER_VIEW"); } }
 
-		// w/ae.cs:641 (a setting checked before the sale is loaded)
+		// ae.wjh (a setting checked before the sale is loaded)
 		internal static bool q()
 		{
 			throw new System.NotSupportedException("w.ag.q");
 		}
 
 		// The DM screen (FormDM).
-		// FormDM.7.Designer.cs:109 (bp, after J)
+		// FormDM.bp (after J)
 		internal static void D()
 		{
 			throw new System.NotSupportedException("w.ag.D");
 		}
 
-		// FormDM.8.Designer.cs:174 (a page header field shown or not)
+		// FormDM.ApplyPostCardLayout (a page header field shown or not)
 		internal static bool K()
 		{
 			throw new System.NotSupportedException("w.ag.K");
 		}
 
-		// FormDM.8.Designer.cs:386-633 (two kind names for the print headings)
+		// FormDM.SetHeadingPhrase, FormDM.SetHeadingText (two kind names for the print headings)
 		internal static string[] c()
 		{
 			throw new System.NotSupportedException("w.ag.c");
 		}
 
-		// FormDM.8.Designer.cs:506 (kind names for the print headings)
+		// FormDM.SetBodyText (kind names for the print headings)
 		internal static string[] x()
 		{
 			throw new System.NotSupportedException("w.ag.x");

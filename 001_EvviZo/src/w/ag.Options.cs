@@ -4,7 +4,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    // The option switches and settings the screens read, in the shape of their siblings in ag.5.cs: those of the
+    // The option switches and settings the screens read, in the shape of their siblings in ag: those of the
     // settings text (OptionOn, t) and the flag columns of the clinic option row.
     internal static partial class ag
     {

@@ -256,7 +256,7 @@ namespace w
 			ә.CloseNotice();
 		}
 
-		// Settings of the record export (set by E.4.cs): quote the fields, and the file layout.
+		// Settings of the record export (set by a(petId, hokenMode)): quote the fields, and the file layout.
 		internal static bool rpo;
 
 		internal static int rpy;

@@ -30,7 +30,7 @@ namespace w
 		}
 
 		// The bodies behind the wrappers of EtcFunction.cs (which calls them as Impl). Those that
-		// e.9.cs holds under other names (same order and types) are joined to them here.
+		// e holds under other names (same order and types) are joined to them here.
 		internal partial class ә
 		{
 			internal static void ShowCalender(TextBox tbx, Form parent)

@@ -6,7 +6,7 @@ namespace w
 	// The state w.e's pieces keep, and the native calls they make.
 	static partial class e
 	{
-		// The measurement-log import and the test log of e.7.cs: fields per imported row, the last
+		// The measurement-log import and the test log of ImportLogFiles: fields per imported row, the last
 		// worker and model written, the warning file (without ".txt") and the error log.
 		private static int rqj = 25;
 
@@ -22,7 +22,7 @@ namespace w
 		[System.Runtime.InteropServices.DllImport("advapi32.dll", EntryPoint = "CredEnumerateW", CharSet = System.Runtime.InteropServices.CharSet.Unicode, SetLastError = true)]
 		private static extern bool a(string filter, int flag, ref int count, ref IntPtr credentials);
 
-		// The customer display and reminder helpers of e.2.cs: the display's serial port (rov), the time of the last
+		// The customer display and reminder helpers of e: the display's serial port (rov), the time of the last
 		// send (rox), the display driver's process (roy), and the edit-control messages get_line_count and
 		// scroll_lines send to a text box (EM_GETLINECOUNT; EM_SCROLL, whose parameter 1 scrolls one line down).
 		private static System.IO.Ports.SerialPort rov;
@@ -35,8 +35,8 @@ namespace w
 		[System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint = "SendMessage")]
 		private static extern int a(System.IntPtr hWnd, int msg, int wParam, int lParam);
 
-		// The settings of the insurance record export (E.4.cs: a(petId, hokenMode) parses them into these fields and
-		// rpo/rpy of e.11.cs, which xik and a(DataRow, int) read).
+		// The settings of the insurance record export (a(petId, hokenMode) parses them into these fields and
+		// rpo/rpy, which xik and a(DataRow, int) read).
 		private static string rpn;
 		private static bool rpp;
 		private static string[] rpq;

@@ -145,80 +145,80 @@ namespace w
 		}
 
 		// The accounting screen (FormAccount), the karte billing (DialogEkarteAccont) and the sales entry (w.ae).
-		// FormAccount.4.cs:1185 (LoadMasterData)
+		// FormAccount.LoadMasterData
 		internal static void c()
 		{
 			throw new NotSupportedException("w.e.c");
 		}
 
-		// FormAccount.7.Designer.cs:315 (a value sent on)
+		// FormAccount.__n4e07408562bedb8b60ce05c1 (a value sent on)
 		internal static void xhr(string value)
 		{
 			throw new NotSupportedException("w.e.xhr");
 		}
 
-		// FormAccount.7.cs:718 (the customer display text)
+		// FormAccount.j (the customer display text)
 		internal static void xgp(string view)
 		{
 			throw new NotSupportedException("w.e.xgp");
 		}
 
-		// FormAccount.7.cs:719 (after xgp)
+		// FormAccount.j (after xgp)
 		internal static void Q()
 		{
 			throw new NotSupportedException("w.e.Q");
 		}
 
-		// FormAccount.8.Designer.cs:693 (CheckSetting)
+		// FormAccount.CheckSetting
 		internal static bool xio(int number, string value)
 		{
 			throw new NotSupportedException("w.e.xio");
 		}
 
-		// FormAccount.6.cs:535-561, DialogEkarteAccont.cs:2308-2314 (the text of a byte array up to a break position)
+		// FormAccount.FormatByByteLength, DialogEkarteAccont.split_text_by_bytes (the text of a byte array up to a break position)
 		internal static object GetStrPosFromByteAry(byte[] bytes, int position)
 		{
 			throw new NotSupportedException("w.e.GetStrPosFromByteAry");
 		}
 
-		// w/ae.3.cs:486-487 (the key of a record written by the command)
+		// ae.SaveSales (the key of a record written by the command)
 		internal static string a(System.Data.SqlClient.SqlCommand command, int id)
 		{
 			throw new NotSupportedException("w.e.a(SqlCommand, int)");
 		}
 
-		// w/ae.3.cs:490 (are the keys still free)
+		// ae.SaveSales (are the keys still free)
 		internal static bool rqu(System.Collections.Generic.List<string> keys)
 		{
 			throw new NotSupportedException("w.e.rqu(List<string>)");
 		}
 
-		// FormSpreadsheet.3.cs:40 (which names w.e GradButton): the gradient buttons back to their normal colours.
+		// FormSpreadsheet.setFocusedbtn (which names w.e GradButton): the gradient buttons back to their normal colours.
 		internal static void btnResetColor()
 		{
 			throw new NotSupportedException("w.e.btnResetColor");
 		}
 
-		// The insurance record export (E.4.cs).
-		// E.4.cs:310 ... (the separator written before every field but the first)
+		// The insurance record export (a(petId, hokenMode)).
+		// xik ... (the separator written before every field but the first)
 		private static string rpm
 		{
 			get { throw new NotSupportedException("w.e.rpm"); }
 		}
 
-		// E.4.cs:306 ... (the text of one field as written to the record)
+		// xik ... (the text of one field as written to the record)
 		private static string z(string value)
 		{
 			throw new NotSupportedException("w.e.z(string)");
 		}
 
-		// E.4.cs:554 (the weight as written when rpz is on)
+		// a (the weight as written when rpz is on)
 		private static string r(string weight)
 		{
 			throw new NotSupportedException("w.e.r(string)");
 		}
 
-		// E.4.cs:550 (the text of the sex code)
+		// a (the text of the sex code)
 		private static string xgc(int sex)
 		{
 			throw new NotSupportedException("w.e.xgc");

@@ -137,21 +137,21 @@ namespace w
 			ShowNotice(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(message), owner);
 		}
 
-		// FormAccount.4.cs:1216 (ReturnToHome): a notice shown for the screen being left goes away with it, as on the
+		// FormAccount.ReturnToHome: a notice shown for the screen being left goes away with it, as on the
 		// other screens' way back (h).
 		internal static void b()
 		{
 			BeforeModeChange();
 		}
 
-		// FormAccount.4.cs:1217 (ReturnToHome), FormAccount.7.Designer.cs:333 (the sub display's colours): a second
+		// FormAccount.ReturnToHome, FormAccount.V (the sub display's colours): a second
 		// screen, the customer's, is connected.
 		internal static bool xhn()
 		{
 			return System.Windows.Forms.Screen.AllScreens.Length > 1;
 		}
 
-		// FormAccount.4.cs:1219 (ReturnToHome): the sub displays the accounting showed close.
+		// FormAccount.ReturnToHome: the sub displays the accounting showed close.
 		internal static void d()
 		{
 			System.Windows.Forms.FormCollection forms = System.Windows.Forms.Application.OpenForms;

@@ -48,7 +48,7 @@ namespace w
 			return a(month_text, ref err);
 		}
 
-		// FormDM.7.Designer.cs:655: the date a period box holds, written out in full; "" when it holds no date.
+		// FormDM.a: the date a period box holds, written out in full; "" when it holds no date.
 		internal static string x(string text)
 		{
 			return Microsoft.VisualBasic.Information.IsDate(text) ? Microsoft.VisualBasic.CompilerServices.Conversions.ToDate(text).ToString("yyyy/MM/dd") : "";
@@ -77,7 +77,7 @@ namespace w
 			return last_name + (string)global::g.kk.xtr() + first_name;
 		}
 
-		// DialogEstimate.cs:2966 (which names w.e CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
+		// DialogEstimate.fnk_totalRyokin (which names w.e CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
 		internal static decimal fnk_hasu_edit(decimal tax)
 		{
 			return EvviZo.FormAccount.woo(tax);

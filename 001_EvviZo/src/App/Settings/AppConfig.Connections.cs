@@ -128,7 +128,7 @@ namespace App.Settings
             }
         }
 
-        // FormSpreadsheet.4.cs:245 (which names AppConfig Tables): the connection of the accounting-software
+        // FormSpreadsheet.ossinsyuka (which names AppConfig Tables): the connection of the accounting-software
         // export. The program holds none: reading it throws NotSupportedException.
         internal static string PCA
         {

@@ -31,7 +31,7 @@ namespace App.Settings
         internal static string CustomerId;
         internal static string UserId;
 
-        // w/ae.3.cs:473 (a hidden part of the sales entry's record key)
+        // ae.SaveSales (a hidden part of the sales entry's record key)
         internal static readonly string ub = Conversions.ToString(ResourceStrings.gxbco());
     }
 }
