@@ -9,8 +9,8 @@ namespace EvviZo
 {
 	/// <summary>
 	/// The treatment dialog's prescription input and lists: an item's six values are the medicine's name, its
-	/// amount, unit, way given, times given and days (or doses) in the columns the first commit's pieces read
-	/// (LoadPsInputFromRow, SavePsItems), and its comment; the consult's items and treatment text as the dialog
+	/// amount, unit, way given, times given and days (or doses) in the columns LoadPsInputFromRow and SavePsItems
+	/// read, and its comment; the consult's items and treatment text as the dialog
 	/// loads and saves them; the pet's prescription sets on their buttons.
 	/// </summary>
 	public partial class DialogEkarteTreatAndPs

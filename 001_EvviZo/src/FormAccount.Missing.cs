@@ -741,7 +741,7 @@ namespace EvviZo
 
 		// Controls the pieces name by their short names: the remains (ChangeAmount_TextChanged, coloured while something remains),
 		// the payment label and its copy in the payment edit panel (K8, Kv), the amount of the deposit
-		// entry (wno). The balances of cb and wop are not evident from the code.
+		// entry (wno). The balances cb and wop show (uyk, x1) have no control of their own: reading one throws.
 		private Control uyd { get { return _lbl_remain_result; } }
 		private Control uyk { get { throw new NotSupportedException("FormAccount.uyk"); } }
 		private Control x1 { get { throw new NotSupportedException("FormAccount.x1"); } }
