@@ -100,7 +100,6 @@ namespace EvviZo
 				sb.Append((string)global::g.kk.amyr());
 				sb.Append((string)global::g.kk.amys());
 				sb.Append((string)global::g.kk.zfh());
-				sb.Append("");
 				sb.Append(Ident);
                 sb.Append((string)global::g.kk.ypo() + Conversions.ToString(mta.w));
                 sb.Append((string)global::g.kk.ypo() + ((hosId != -1) ? Conversions.ToString(hosId) : ((string)global::g.kk.absg())));

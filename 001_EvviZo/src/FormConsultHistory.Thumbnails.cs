@@ -34,7 +34,7 @@ namespace EvviZo
 				get { return tpc; }
 			}
 
-			// As Thumbnail.ErrMsg: the frame's visibility.
+			// The error state: fd has no error label of its own, so it shows or hides the whole frame.
 			internal bool ErrMsg
 			{
 				get { return tpa.Visible; }
