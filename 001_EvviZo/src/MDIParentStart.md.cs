@@ -686,7 +686,7 @@ namespace EvviZo
                             cm.CommandText = (string)g.kk.abqg() + w.ac.w9 + (string)g.kk.abqh() + stockbp + (string)g.kk.acbe();
                             cm.ExecuteNonQuery();
                         }
-                        catch (Exception ex)
+                        catch (Exception)
                         {
                             ProjectData.ClearProjectError();
                         }
@@ -708,7 +708,7 @@ namespace EvviZo
                             cm.CommandText = (string)g.kk.yyj() + w.ac.w9 + (string)g.kk.absj() + stockbp + (string)g.kk.acbf();
                             cm.ExecuteNonQuery();
                         }
-                        catch (Exception ex)
+                        catch (Exception)
                         {
                             ProjectData.ClearProjectError();
                         }

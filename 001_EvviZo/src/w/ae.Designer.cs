@@ -537,7 +537,7 @@ namespace w
 			
 				if (dr.Length != 0)
 				{
-					str = ((string)Convert.ToString(dr[0]["項目名称"]));
+					str = Convert.ToString(dr[0]["項目名称"]);
 				}
 			}
 			catch (Exception ex)
