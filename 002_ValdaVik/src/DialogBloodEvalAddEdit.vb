@@ -8,18 +8,18 @@ Public Class DialogBloodEvalAddEdit
         edit_row = row_edit
     End Sub
     Private Sub DialogBloodEvalAddEdit_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        AddHandler tbx_title.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_title.Enter, AddressOf W.W.SelectAllText_Enter
-        AddHandler tbx_title.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_title.KeyPress, AddressOf W.W.TextBoxKeyPressCheck
-        AddHandler tbx_title.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx_title.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_title.Enter, AddressOf W.CommonModule.SelectAllText_Enter
+        AddHandler tbx_title.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_title.KeyPress, AddressOf W.CommonModule.TextBoxKeyPressCheck
+        AddHandler tbx_title.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_title.ImeMode = System.Windows.Forms.ImeMode.Hiragana
 
-        AddHandler tbx_eval.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_eval.Enter, AddressOf W.W.SelectAllText_Enter
-        AddHandler tbx_eval.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_eval.KeyPress, AddressOf W.W.TextBoxKeyPressCheck
-        AddHandler tbx_eval.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx_eval.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_eval.Enter, AddressOf W.CommonModule.SelectAllText_Enter
+        AddHandler tbx_eval.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_eval.KeyPress, AddressOf W.CommonModule.TextBoxKeyPressCheck
+        AddHandler tbx_eval.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_eval.ImeMode = System.Windows.Forms.ImeMode.Hiragana
 
         If edit_row Is Nothing Then

@@ -19,11 +19,11 @@ Public Class DialogBloodFindingAddEdit
     End Sub
 
     Private Sub FormBloodFindingAddEdit_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        AddHandler tbx_finding.Enter, AddressOf MyUtility.ChangeControlBackColor_Enter
-        AddHandler tbx_finding.Enter, AddressOf MyUtility.TextBoxAllSelect_Enter
-        AddHandler tbx_finding.Leave, AddressOf MyUtility.ChangeControlBackColor_Leave
-        AddHandler tbx_finding.KeyPress, AddressOf MyUtility.TextBoxUnleashableChar_KeyPress
-        AddHandler tbx_finding.TextChanged, AddressOf MyUtility.TextBoxTextChangedCheck
+        AddHandler tbx_finding.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_finding.Enter, AddressOf CommonModule.SelectAllText_Enter
+        AddHandler tbx_finding.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_finding.KeyPress, AddressOf CommonModule.TextBoxKeyPressCheck
+        AddHandler tbx_finding.TextChanged, AddressOf CommonModule.TextBoxTextChangedCheck
         tbx_finding.ImeMode = Windows.Forms.ImeMode.Hiragana
 
         If row_data Is Nothing Then

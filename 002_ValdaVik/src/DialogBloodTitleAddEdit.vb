@@ -31,10 +31,10 @@ Partial Class DialogBloodTitleAddEdit
                 Me.tbx_name.Text = CType(CurrentDataRow.Item(W.ap.ihl), String)
         End Select
         ' Both Enter handlers run, in the order they are added.
-        AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.W.ChangeControlBackColor_Enter)
-        AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.W.ath)
-        AddHandler Me.tbx_name.Leave, New System.EventHandler(AddressOf W.W.ChangeControlBackColor_Leave)
-        AddHandler Me.tbx_name.KeyPress, New KeyPressEventHandler(AddressOf W.W.TextBoxByteSizeLimit)
+        AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.CommonModule.ChangeControlBackColor_Enter)
+        AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.CommonModule.ath)
+        AddHandler Me.tbx_name.Leave, New System.EventHandler(AddressOf W.CommonModule.ChangeControlBackColor_Leave)
+        AddHandler Me.tbx_name.KeyPress, New KeyPressEventHandler(AddressOf W.CommonModule.TextBoxByteSizeLimit)
         Me.tbx_name.ImeMode = ImeMode.Hiragana
     End Sub
 

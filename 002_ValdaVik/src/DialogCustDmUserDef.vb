@@ -38,10 +38,10 @@ Public Class DialogCustDmUserDef
     ''' <remarks></remarks>
     Private Sub Init_textBox(ByVal tbx As TextBox)
         ' Load runs once per form instance, so each handler is attached once per box.
-        AddHandler tbx.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx.Enter, AddressOf W.W.ath
-        AddHandler tbx.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx.Enter, AddressOf W.CommonModule.ath
+        AddHandler tbx.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx.ImeMode = Windows.Forms.ImeMode.Hiragana
     End Sub
 

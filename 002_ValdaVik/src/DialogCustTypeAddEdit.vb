@@ -32,7 +32,7 @@ Public Class DialogCustTypeAddEdit
         pnl_custtype_color.BackColor = If(color_border = 0, Color.White, Color.FromArgb(color_border))
 
         AddHandler tbx_custtype.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx_custtype.Enter, AddressOf CommonModule.tbx_all_SelectText
+        AddHandler tbx_custtype.Enter, AddressOf CommonModule.SelectAll
         AddHandler tbx_custtype.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
         AddHandler tbx_custtype.KeyPress, AddressOf CommonModule.TextBoxByteSizeLimit
         tbx_custtype.ImeMode = Windows.Forms.ImeMode.Hiragana

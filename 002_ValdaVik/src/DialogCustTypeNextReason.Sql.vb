@@ -7,7 +7,7 @@ Partial Class DialogCustTypeNextReason
     ''' 一覧から消えた顧客類別を削除するSQL (IDのリストが空なら空文字)。値はパラメータで渡す
     ''' </summary>
     Private Function CreateDeleteForCustType(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.W.DeleteByIdsSql(cmd, ad.MST_CUSTTYPE, My.Resources.ap.cnd, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_CUSTTYPE, My.Resources.ap.cnd, ids)
     End Function
 
     ''' <summary>
@@ -37,7 +37,7 @@ Partial Class DialogCustTypeNextReason
     ''' 一覧から消えた次回理由を削除するSQL (IDのリストが空なら空文字)
     ''' </summary>
     Private Function CreateDeleteForNextReason(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.W.DeleteByIdsSql(cmd, ad.MST_NEXT_REASON, My.Resources.ap.cmn, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_NEXT_REASON, My.Resources.ap.cmn, ids)
     End Function
 
     ''' <summary>

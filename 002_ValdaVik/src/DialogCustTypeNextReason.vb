@@ -23,10 +23,10 @@ Public Class DialogCustTypeNextReason
     Private Sub DialogCustTypeNextReason_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'C1FlexGridBaseオブジェクトの設定
-        W.W.SetC1FlexGridBase(c1fg_custtype)
+        W.CommonModule.SetC1FlexGridBase(c1fg_custtype)
         'C1FlexGridBaseオブジェクトの設定
-        W.W.SetC1FlexGridBase(c1fg_next_reason)
-        W.W.SetC1RowGlyph(c1fg_next_reason)
+        W.CommonModule.SetC1FlexGridBase(c1fg_next_reason)
+        W.CommonModule.SetC1RowGlyph(c1fg_next_reason)
 
         Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ad.MST_CUSTTYPE), ad.W)
             sqlAdapter.Fill(ms_custtype)
@@ -110,7 +110,7 @@ Public Class DialogCustTypeNextReason
     ''' <remarks></remarks>
     Private Sub btn_ok_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_ok.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' No is the default button, so pressing Enter alone does not save.
         If MessageBox.Show(My.Resources.ap.jzm, My.Resources.ap.bck, _
@@ -135,7 +135,7 @@ Public Class DialogCustTypeNextReason
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btn_cancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' Ask before discarding only when something was changed. Edits made in this dialog live
         ' only in ms_custtype and ms_next_reason until OK is confirmed.
@@ -261,7 +261,7 @@ Public Class DialogCustTypeNextReason
     ''' <remarks></remarks>
     Private Sub btn_add_custtype_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_add_custtype.Click
         '通知メッセージを消す
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' At most 15 categories are allowed; the count excludes fixed rows.
         If c1fg_custtype.Rows.Count - c1fg_custtype.Rows.Fixed >= 15 Then
@@ -269,7 +269,7 @@ Public Class DialogCustTypeNextReason
             MessageBox.Show(My.Resources.ap.jzg, My.Resources.ap.jzh, MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         ElseIf New DialogCustTypeAddEdit(ms_custtype, Nothing).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(My.Resources.ap.jzi, Me)
+            W.CommonModule.ShowNotice(My.Resources.ap.jzi, Me)
 
             SetCustTypeInfo()
             c1fg_custtype.Row = c1fg_custtype.Rows.Count - 1
@@ -288,7 +288,7 @@ Public Class DialogCustTypeNextReason
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btn_edit_custtype_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_edit_custtype.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         With Me.c1fg_custtype
             If .Row < .Rows.Fixed Then
                 MessageBox.Show(My.Resources.ap.jza, My.Resources.ap.dwo, MessageBoxButtons.OK)
@@ -304,7 +304,7 @@ Public Class DialogCustTypeNextReason
             End If
 
             If New DialogCustTypeAddEdit(ms_custtype, row_cust_type).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                W.W.ShowNotice(My.Resources.ap.jzf, Me)
+                W.CommonModule.ShowNotice(My.Resources.ap.jzf, Me)
                 ' SetCustTypeInfo clears the selection, so the index is saved and restored.
                 Dim selectedIndex As Integer = .Row
                 SetCustTypeInfo()
@@ -324,7 +324,7 @@ Public Class DialogCustTypeNextReason
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btn_delete_custtype_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_delete_custtype.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         With Me.c1fg_custtype
             If .Row < .Rows.Fixed Then
                 MessageBox.Show(My.Resources.ap.jyz, My.Resources.ap.jza, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -361,7 +361,7 @@ Public Class DialogCustTypeNextReason
                 ' 2, so row 2 is selected.
                 .Row = If(selectedIndex <= .Rows.Count - .Rows.Fixed, _
                         selectedIndex, selectedIndex - 1)
-                W.W.ShowNotice(My.Resources.ap.jze, Me)
+                W.CommonModule.ShowNotice(My.Resources.ap.jze, Me)
                 m_is_edited = True
             End If
         End With
@@ -396,12 +396,12 @@ Public Class DialogCustTypeNextReason
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btn_add_next_reason_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_add_next_reason.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If New DialogNextReasonAddEdit(ms_next_reason, Nothing).ShowDialog(Me) _
                 = Windows.Forms.DialogResult.OK Then
 
-            W.W.ShowNotice(My.Resources.ap.jyx, Me)
+            W.CommonModule.ShowNotice(My.Resources.ap.jyx, Me)
 
             SetNextReasonInfo()
             c1fg_next_reason.Row = c1fg_next_reason.Rows.Count - 1
@@ -420,7 +420,7 @@ Public Class DialogCustTypeNextReason
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btn_edit_next_reason_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_edit_next_reason.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         With Me.c1fg_next_reason
             If .Row < .Rows.Fixed Then
                 MessageBox.Show(My.Resources.ap.jyr, My.Resources.ap.jyv, MessageBoxButtons.OK)
@@ -437,7 +437,7 @@ Public Class DialogCustTypeNextReason
                         String.Concat(My.Resources.ap.jyq, CType(.Item(.Row, My.Resources.ap.cmp), Integer)))(0)
                 End If
                 If New DialogNextReasonAddEdit(ms_next_reason, row_next_reason).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                    W.W.ShowNotice(My.Resources.ap.jyw, Me)
+                    W.CommonModule.ShowNotice(My.Resources.ap.jyw, Me)
                     ' SetNextReasonInfo clears the selection, so the index is saved and restored.
                     Dim selectedIndex As Integer = .Row
                     SetNextReasonInfo()
@@ -490,9 +490,9 @@ Public Class DialogCustTypeNextReason
 
             Dim selectedIndex As Integer = .Row
             SetNextReasonInfo()
-            W.W.SelectNearRow(selectedIndex, Me.c1fg_next_reason)
+            W.CommonModule.SelectNearRow(selectedIndex, Me.c1fg_next_reason)
 
-            W.W.ShowNotice(String.Concat(My.Resources.ap.bes, CType(.Item(.Row, My.Resources.ap.cms), String), My.Resources.ap.bew), Me)
+            W.CommonModule.ShowNotice(String.Concat(My.Resources.ap.bes, CType(.Item(.Row, My.Resources.ap.cms), String), My.Resources.ap.bew), Me)
             m_is_edited = True
 
         End With

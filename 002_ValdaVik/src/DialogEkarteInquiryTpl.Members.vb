@@ -1,4 +1,4 @@
-' DialogEkarteInquiryTpl: the SQL pieces and column names (RS) and the messages (Ea) its pieces use, Util hands on to W.W
+' DialogEkarteInquiryTpl: the SQL pieces and column names (RS) and the messages (Ea) its pieces use, Util hands on to W.CommonModule
 ' and W.ad, and the delete SQL of the templates.
 Partial Public Class DialogEkarteInquiryTpl
     Private NotInheritable Class RS
@@ -228,22 +228,22 @@ Partial Public Class DialogEkarteInquiryTpl
         End Class
         Friend NotInheritable Class CommonFunc
             Friend Shared Sub EraseNotice()
-                Global.W.W.EraseNotice()
+                Global.W.CommonModule.EraseNotice()
             End Sub
             Friend Shared Sub ShowNotice(msg As String, parent As Form)
-                Global.W.W.ShowNotice(msg, parent)
+                Global.W.CommonModule.ShowNotice(msg, parent)
             End Sub
             Friend Shared Sub SelectNearRow(idx As Integer, c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
-                Global.W.W.SelectNearRow(idx, c1fg)
+                Global.W.CommonModule.SelectNearRow(idx, c1fg)
             End Sub
             Friend Shared Sub SetC1FlexGridBase(c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
-                Global.W.W.SetC1FlexGridBase(c1fg)
+                Global.W.CommonModule.SetC1FlexGridBase(c1fg)
             End Sub
             Friend Shared Sub SetC1RowGlyph(c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
-                Global.W.W.SetC1RowGlyph(c1fg)
+                Global.W.CommonModule.SetC1RowGlyph(c1fg)
             End Sub
             Friend Shared Sub TextBoxReadOnly(tbx As TextBox)
-                Global.W.W.TextBoxReadOnly(tbx)
+                Global.W.CommonModule.TextBoxReadOnly(tbx)
             End Sub
         End Class
     End Class

@@ -52,11 +52,11 @@ Partial Public Class DialogEkarteMedTermAddEdit
     End Sub
 
     Private Sub InputControl_Enter(sender As Object, e As EventArgs)
-        Global.W.W.SelectText(sender, e)
+        Global.W.CommonModule.SelectText(sender, e)
     End Sub
 
     Private Sub WF_KeyPress_Enter(sender As Object, e As KeyPressEventArgs)
-        Global.W.W.txt_KeyPress(sender, e)
+        Global.W.CommonModule.txt_KeyPress(sender, e)
     End Sub
 
     Friend Shared ReadOnly Property ITEM_ID() As String

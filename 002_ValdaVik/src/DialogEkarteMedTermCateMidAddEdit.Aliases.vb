@@ -1,5 +1,5 @@
 ' DialogEkarteMedTermCateMidAddEdit: the names its pieces use. Resources.Res is the hidden table W.ap; the two
-' input handlers hand on to W.W.
+' input handlers hand on to W.CommonModule.
 Partial Class DialogEkarteMedTermCateMidAddEdit
     Private NotInheritable Class Resources
         Friend NotInheritable Class Res
@@ -136,9 +136,9 @@ Partial Class DialogEkarteMedTermCateMidAddEdit
         End Class
     End Class
     Private Sub テキストボックス全選択(sender As Object, e As EventArgs)
-        Global.W.W.SelectText(sender, e)
+        Global.W.CommonModule.SelectText(sender, e)
     End Sub
     Private Sub Enter_KeyDown(sender As Object, e As KeyPressEventArgs)
-        Global.W.W.txt_KeyPress(sender, e)
+        Global.W.CommonModule.txt_KeyPress(sender, e)
     End Sub
 End Class

@@ -135,11 +135,11 @@ Partial Class DialogEkartePrescriptionFile
     ''' 処理の開始を通知する
     ''' </summary>
     Private Sub MTMSTestStart(ByVal caption As String)
-        Global.W.W.ShowNotice(caption, Me)
+        Global.W.CommonModule.ShowNotice(caption, Me)
     End Sub
 
     Private Function lenb(ByVal str As String) As Integer
-        Return Global.W.W.GetLenBByTextBox(str)
+        Return Global.W.CommonModule.GetLenBByTextBox(str)
     End Function
 
     Friend Shared ReadOnly Property msg_cnt_9000() As String
@@ -746,7 +746,7 @@ Partial Class DialogEkartePrescriptionFile
     End Property
     Friend Shared ReadOnly Property gsDefaultFontName() As String
         Get
-            Return Global.W.W.FONT_NAME_DEFAULT
+            Return Global.W.CommonModule.FONT_NAME_DEFAULT
         End Get
     End Property
 

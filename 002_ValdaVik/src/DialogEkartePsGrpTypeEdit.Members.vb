@@ -71,6 +71,6 @@ Partial Public Class DialogEkartePsGrpTypeEdit
         Return FilterSuffixText
     End Function
     Private Function GetLenB(ByVal str As String) As Integer
-        Return Global.W.W.GetLenBByTextBox(str)
+        Return Global.W.CommonModule.GetLenBByTextBox(str)
     End Function
 End Class

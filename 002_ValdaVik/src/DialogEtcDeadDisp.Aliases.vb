@@ -1,10 +1,10 @@
-' DialogEtcDeadDisp: the names its pieces use: CommonFunc is W.W, DbCommon the connection W.ad.W and the table
+' DialogEtcDeadDisp: the names its pieces use: CommonFunc is W.CommonModule, DbCommon the connection W.ad.W and the table
 ' W.ad.MST_DEAD_LOST.
 Partial Class DialogEtcDeadDisp
 
 
     Private NotInheritable Class CommonFunc
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     Private NotInheritable Class DbCommon

@@ -49,54 +49,54 @@ Public Class DialogFriendAddEdit
     Private Sub SetControlsShine()
 
         'シャイン
-        AddHandler tbx_name.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_name.Enter, AddressOf W.W.SelectText
-        AddHandler tbx_name.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_name.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
-        AddHandler tbx_name.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx_name.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_name.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler tbx_name.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
+        AddHandler tbx_name.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_name.ImeMode = ImeMode.Hiragana
 
-        AddHandler tbx_addr.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_addr.Enter, AddressOf W.W.SelectText
-        AddHandler tbx_addr.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_addr.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
-        AddHandler tbx_addr.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx_addr.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_addr.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler tbx_addr.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_addr.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
+        AddHandler tbx_addr.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_addr.ImeMode = ImeMode.Hiragana
 
-        AddHandler tbx_tel1.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_tel1.Enter, AddressOf W.W.SelectText
-        AddHandler tbx_tel1.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_tel1.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
-        AddHandler tbx_tel1.KeyPress, AddressOf W.W.InputControlNumericAndHyphon
+        AddHandler tbx_tel1.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_tel1.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler tbx_tel1.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_tel1.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
+        AddHandler tbx_tel1.KeyPress, AddressOf W.CommonModule.InputControlNumericAndHyphon
         tbx_tel1.ImeMode = ImeMode.Disable
 
-        AddHandler cbbx_tel1_type.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler cbbx_tel1_type.Enter, AddressOf W.W.SelectText
-        AddHandler cbbx_tel1_type.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler cbbx_tel1_type.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
+        AddHandler cbbx_tel1_type.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler cbbx_tel1_type.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler cbbx_tel1_type.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler cbbx_tel1_type.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
         cbbx_tel1_type.ImeMode = ImeMode.Disable
 
-        AddHandler tbx_tel2.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_tel2.Enter, AddressOf W.W.SelectText
-        AddHandler tbx_tel2.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_tel2.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
-        AddHandler tbx_tel2.KeyPress, AddressOf W.W.InputControlNumericAndHyphon
+        AddHandler tbx_tel2.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_tel2.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler tbx_tel2.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_tel2.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
+        AddHandler tbx_tel2.KeyPress, AddressOf W.CommonModule.InputControlNumericAndHyphon
         tbx_tel2.ImeMode = ImeMode.Disable
 
-        AddHandler cbbx_tel2_type.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler cbbx_tel2_type.Enter, AddressOf W.W.SelectText
-        AddHandler cbbx_tel2_type.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler cbbx_tel2_type.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
+        AddHandler cbbx_tel2_type.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler cbbx_tel2_type.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler cbbx_tel2_type.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler cbbx_tel2_type.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
         cbbx_tel2_type.ImeMode = ImeMode.Disable
 
-        AddHandler tbx_memo.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_memo.Enter, AddressOf W.W.SelectText
-        AddHandler tbx_memo.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_memo.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
-        AddHandler tbx_memo.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx_memo.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_memo.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler tbx_memo.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_memo.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
+        AddHandler tbx_memo.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_memo.ImeMode = ImeMode.Hiragana
 
-        AddHandler cbbx_friend_type.KeyPress, AddressOf W.W.ENTER_KeyDown_EventHandler
+        AddHandler cbbx_friend_type.KeyPress, AddressOf W.CommonModule.ENTER_KeyDown_EventHandler
 
     End Sub
 

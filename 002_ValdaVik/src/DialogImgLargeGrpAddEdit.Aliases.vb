@@ -1,5 +1,5 @@
 ' DialogImgLargeGrpAddEdit: the column names, captions and messages its pieces use and
-' W.W's helpers (quaravel).
+' W.CommonModule's helpers (quaravel).
 Partial Class DialogImgLargeGrpAddEdit
 
     Private NotInheritable Class field
@@ -71,7 +71,7 @@ Partial Class DialogImgLargeGrpAddEdit
     End Property
 
     Private NotInheritable Class quaravel
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
 End Class

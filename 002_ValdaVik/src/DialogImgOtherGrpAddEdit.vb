@@ -54,11 +54,11 @@ Public Class DialogImgOtherGrpAddEdit
         End If
 
         ''その他情報
-        AddHandler tbx_other.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_other.Enter, AddressOf W.W.ath
-        AddHandler tbx_other.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_other.KeyPress, AddressOf W.W.ati
-        AddHandler tbx_other.TextChanged, AddressOf W.W.TextBoxTextChangedCheck
+        AddHandler tbx_other.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_other.Enter, AddressOf W.CommonModule.ath
+        AddHandler tbx_other.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_other.KeyPress, AddressOf W.CommonModule.ati
+        AddHandler tbx_other.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_other.ImeMode = ImeMode.Hiragana
     End Sub
 

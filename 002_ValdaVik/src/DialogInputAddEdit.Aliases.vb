@@ -1,4 +1,4 @@
-' DialogInputAddEdit: the titles and texts its pieces use (basmsg) and W.W's helpers (WControl).
+' DialogInputAddEdit: the titles and texts its pieces use (basmsg) and W.CommonModule's helpers (WControl).
 Partial Class DialogInputAddEdit
 
     Private NotInheritable Class basmsg
@@ -50,7 +50,7 @@ Partial Class DialogInputAddEdit
     End Class
 
     Private NotInheritable Class WControl
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
 End Class

@@ -6,7 +6,7 @@ Public Class DialogKensaAgeType
         AddHandler tbx_puppykitty.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_puppykitty.Leave, AddressOf ChangeControlBackColor_Leave
         AddHandler tbx_puppykitty.KeyPress, AddressOf InputControlNumeric
-        WW.SetTextLimitLength(Me.tbx_puppykitty)
+        CommonModule.SetTextLimitLength(Me.tbx_puppykitty)
         tbx_puppykitty.ImeMode = Windows.Forms.ImeMode.Disable
         ' An empty context menu replaces the built-in one, so right-click paste is not offered.
         tbx_puppykitty.ContextMenu = New ContextMenu
@@ -14,7 +14,7 @@ Public Class DialogKensaAgeType
         AddHandler tbx_geriatric.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_geriatric.Leave, AddressOf ChangeControlBackColor_Leave
         AddHandler tbx_geriatric.KeyPress, AddressOf InputControlNumeric
-        WW.SetTextLimitLength(Me.tbx_geriatric)
+        CommonModule.SetTextLimitLength(Me.tbx_geriatric)
         tbx_geriatric.ImeMode = Windows.Forms.ImeMode.Disable
         tbx_geriatric.ContextMenu = New ContextMenu
 

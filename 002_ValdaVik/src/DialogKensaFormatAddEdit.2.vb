@@ -4,8 +4,8 @@ Partial Class DialogKensaFormatAddEdit
     ''' 表示データ名の入力: Enter は TAB にし、MaxLength (Shift_JIS のバイト数) を超える文字は受け付けない
     ''' </summary>
     Private Sub TbxFormatName_KeyPress(sender As Object, e As KeyPressEventArgs)
-        Global.W.W.txt_KeyPress(sender, e)
-        Global.W.W.TextBoxByteSizeLimit(sender, e)
+        Global.W.CommonModule.txt_KeyPress(sender, e)
+        Global.W.CommonModule.TextBoxByteSizeLimit(sender, e)
     End Sub
 
 End Class

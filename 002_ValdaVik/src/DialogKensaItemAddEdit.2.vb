@@ -104,32 +104,32 @@ Partial Public Class DialogKensaItemAddEdit
         Call set_textbox_function(tbx_name)
         ' The character limit here works together with the byte-size check added on KeyPress.
         tbx_name.MaxLength = 40
-        AddHandler tbx_name.KeyPress, AddressOf W.W.TextBoxByteSizeLimit
+        AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.TextBoxByteSizeLimit
         tbx_name.ImeMode = ImeMode.Hiragana
 
-        AddHandler cbbx_category.GotFocus, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler cbbx_category.LostFocus, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler cbbx_category.KeyPress, AddressOf W.W.ComboBoxSize20
+        AddHandler cbbx_category.GotFocus, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler cbbx_category.LostFocus, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler cbbx_category.KeyPress, AddressOf W.CommonModule.ComboBoxSize20
         cbbx_category.ImeMode = ImeMode.Hiragana
 
         Call set_textbox_function(tbx_unit)
-        AddHandler tbx_unit.KeyPress, AddressOf W.W.TextSize10
+        AddHandler tbx_unit.KeyPress, AddressOf W.CommonModule.TextSize10
         tbx_unit.ImeMode = ImeMode.Off
 
         Call set_textbox_function(tbx_code)
-        AddHandler tbx_code.KeyPress, AddressOf W.W.TextSize12
+        AddHandler tbx_code.KeyPress, AddressOf W.CommonModule.TextSize12
         tbx_code.ImeMode = ImeMode.Disable
 
         Call set_textbox_function(tbx_eval_high)
-        AddHandler tbx_eval_high.TextChanged, AddressOf W.W.NumberLimit
+        AddHandler tbx_eval_high.TextChanged, AddressOf W.CommonModule.NumberLimit
         tbx_eval_high.ImeMode = ImeMode.Hiragana
 
         Call set_textbox_function(tbx_eval_nrml)
-        AddHandler tbx_eval_nrml.TextChanged, AddressOf W.W.NumberLimit
+        AddHandler tbx_eval_nrml.TextChanged, AddressOf W.CommonModule.NumberLimit
         tbx_eval_nrml.ImeMode = ImeMode.Hiragana
 
         Call set_textbox_function(tbx_eval_low)
-        AddHandler tbx_eval_low.TextChanged, AddressOf W.W.NumberLimit
+        AddHandler tbx_eval_low.TextChanged, AddressOf W.CommonModule.NumberLimit
         tbx_eval_low.ImeMode = ImeMode.Hiragana
 
         Call set_textboxNutritionHealth(tbx_dog_p_low)
@@ -156,19 +156,19 @@ Partial Public Class DialogKensaItemAddEdit
         Call set_textboxNutritionHealth(tbx_user4_high)
     End Sub
     Private Sub set_textbox_function(ByVal tbx As TextBox)
-        AddHandler tbx.GotFocus, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx.Click, AddressOf W.W.SelectAllText
-        AddHandler tbx.LostFocus, AddressOf W.W.ChangeControlBackColor_Leave
+        AddHandler tbx.GotFocus, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx.Click, AddressOf W.CommonModule.SelectAllText
+        AddHandler tbx.LostFocus, AddressOf W.CommonModule.ChangeControlBackColor_Leave
     End Sub
 
     Private Sub set_textboxNutritionHealth(ByVal tbx As TextBox)
-        AddHandler tbx.GotFocus, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx.Click, AddressOf W.W.SelectAllText
-        AddHandler tbx.LostFocus, AddressOf W.W.ChangeControlBackColor_Leave
+        AddHandler tbx.GotFocus, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx.Click, AddressOf W.CommonModule.SelectAllText
+        AddHandler tbx.LostFocus, AddressOf W.CommonModule.ChangeControlBackColor_Leave
 
         ' Each range box is limited to 6 characters.
         tbx.MaxLength = 6
-        AddHandler tbx.KeyPress, AddressOf W.W.TextBoxByteSizeLimit
+        AddHandler tbx.KeyPress, AddressOf W.CommonModule.TextBoxByteSizeLimit
         tbx.ImeMode = ImeMode.Off
         ' An empty ContextMenu replaces the default right-click edit menu, so right-click paste is
         ' not offered in these boxes.

@@ -15,7 +15,7 @@ Partial Class DialogKensaUser
     ''' 名前の入力を MaxLength (Shift_JIS のバイト数) までにする
     ''' </summary>
     Private Sub M(sender As Object, e As KeyPressEventArgs)
-        Global.W.W.TextBoxByteSizeLimit(sender, e)
+        Global.W.CommonModule.TextBoxByteSizeLimit(sender, e)
     End Sub
 
 End Class

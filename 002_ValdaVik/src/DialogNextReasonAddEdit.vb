@@ -25,7 +25,7 @@ Public Class DialogNextReasonAddEdit
         End If
         'Textbox制御
         AddHandler tbx_nextreason.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx_nextreason.Enter, AddressOf CommonModule.tbx_all_SelectText
+        AddHandler tbx_nextreason.Enter, AddressOf CommonModule.SelectAll
         AddHandler tbx_nextreason.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
         AddHandler tbx_nextreason.KeyPress, AddressOf CommonModule.TextBoxByteSizeLimit
         tbx_nextreason.ImeMode = Windows.Forms.ImeMode.Hiragana

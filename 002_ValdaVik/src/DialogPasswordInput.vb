@@ -15,10 +15,10 @@ Public Class DialogPasswordInput
     End Sub
 
     Private Sub DialogPasswordInput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        AddHandler tbx_input.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_input.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_input.KeyPress, AddressOf W.W.InputControlNumericAlphabet
-        W.W.ati(Me.tbx_input)
+        AddHandler tbx_input.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_input.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_input.KeyPress, AddressOf W.CommonModule.InputControlNumericAlphabet
+        W.CommonModule.ati(Me.tbx_input)
         tbx_input.ImeMode = ImeMode.Disable
 
         Select Case m_mode

@@ -22,10 +22,10 @@ Public Class DialogPetBuildAddEdit
             btn_ok.Text = CStr(W.ap.bdk())
             tbx_name.Text = CStr(row_edit(CStr(W.ap.gsl())))
         End If
-        AddHandler tbx_name.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_name.Enter, AddressOf W.W.ath
-        AddHandler tbx_name.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_name.KeyPress, AddressOf W.W.TextBoxByteSizeLimit
+        AddHandler tbx_name.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_name.Enter, AddressOf W.CommonModule.ath
+        AddHandler tbx_name.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.TextBoxByteSizeLimit
         tbx_name.ImeMode = ImeMode.Hiragana
     End Sub
 

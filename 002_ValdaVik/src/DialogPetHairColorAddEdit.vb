@@ -49,7 +49,7 @@ Public Class DialogPetHairColorAddEdit
         End If
         'IMEモード入力可
         AddHandler tbx_name.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx_name.Enter, AddressOf CommonModule.TextBox_Enter
+        AddHandler tbx_name.Enter, AddressOf CommonModule.SelectAll
         AddHandler tbx_name.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
         AddHandler tbx_name.KeyPress, AddressOf CommonModule.TextBoxByteSizeLimit
         tbx_name.ImeMode = ImeMode.Hiragana

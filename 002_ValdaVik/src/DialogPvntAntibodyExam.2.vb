@@ -71,11 +71,11 @@ Partial Public Class DialogPvntAntibodyExam
         End Try
 
         'グリッドの基本設定
-        Call Global.W.W.SetC1FlexGridBase(c1fg_abt)
-        Call Global.W.W.SetC1FlexGridBase(c1fg_abt_result)
+        Call Global.W.CommonModule.SetC1FlexGridBase(c1fg_abt)
+        Call Global.W.CommonModule.SetC1FlexGridBase(c1fg_abt_result)
 
-        Call Global.W.W.SetC1RowGlyph(c1fg_abt)
-        Call Global.W.W.SetC1RowGlyph(c1fg_abt_result)
+        Call Global.W.CommonModule.SetC1RowGlyph(c1fg_abt)
+        Call Global.W.CommonModule.SetC1RowGlyph(c1fg_abt_result)
 
         '抗体検査グリッド
         c1fg_abt.ImeMode = Windows.Forms.ImeMode.Disable
@@ -99,15 +99,15 @@ Partial Public Class DialogPvntAntibodyExam
         hq.BackColor = Color.FromArgb(198, 217, 240)
 
         'テキストボックス色設定(料金番号)
-        AddHandler tbx_abt_ryokin_no.Enter, AddressOf Global.W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_abt_ryokin_no.Leave, AddressOf Global.W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_abt_ryokin_no.KeyPress, AddressOf Global.W.W.InputControlNumeric
+        AddHandler tbx_abt_ryokin_no.Enter, AddressOf Global.W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_abt_ryokin_no.Leave, AddressOf Global.W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_abt_ryokin_no.KeyPress, AddressOf Global.W.CommonModule.InputControlNumeric
         tbx_abt_ryokin_no.ImeMode = Windows.Forms.ImeMode.Disable
         ' The fee number starts empty for every new dialog.
         tbx_abt_ryokin_no.Text = ""
 
-        Call Global.W.W.SetC1FlexGridBase(c1fg_vacchk)
-        Call Global.W.W.SetC1RowGlyph(c1fg_vacchk)
+        Call Global.W.CommonModule.SetC1FlexGridBase(c1fg_vacchk)
+        Call Global.W.CommonModule.SetC1RowGlyph(c1fg_vacchk)
 
         '折り返し
         c1fg_vacchk.Styles.Normal.WordWrap = True
@@ -134,9 +134,9 @@ Partial Public Class DialogPvntAntibodyExam
         hn.BackColor = Color.FromArgb(198, 217, 240)
 
         'テキストボックス色設定(料金番号)
-        AddHandler tbx_vacchk_ryokin_no.Enter, AddressOf Global.W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_vacchk_ryokin_no.Leave, AddressOf Global.W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_vacchk_ryokin_no.KeyPress, AddressOf Global.W.W.InputControlNumeric
+        AddHandler tbx_vacchk_ryokin_no.Enter, AddressOf Global.W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_vacchk_ryokin_no.Leave, AddressOf Global.W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_vacchk_ryokin_no.KeyPress, AddressOf Global.W.CommonModule.InputControlNumeric
         tbx_vacchk_ryokin_no.ImeMode = Windows.Forms.ImeMode.Disable
         tbx_vacchk_ryokin_no.Text = ""
 
@@ -152,7 +152,7 @@ Partial Public Class DialogPvntAntibodyExam
     Private Sub btn_ok_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
         'お知らせクリア
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
 
         ' No is the default button, and any answer other than Yes leaves without touching the
         ' database.
@@ -204,7 +204,7 @@ Partial Public Class DialogPvntAntibodyExam
     Private Sub btn_cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
 
         'お知らせクリア
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
 
         '変更があった場合、確認メッセージを表示する
         If hr = True Then

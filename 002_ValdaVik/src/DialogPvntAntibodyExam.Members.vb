@@ -185,11 +185,11 @@ Partial Public Class DialogPvntAntibodyExam
     ''' 料金番号の料金名と金額を表示する
     ''' </summary>
     Private Sub GetRyokinPrice(ByVal ryokinNo As String, ByVal lblName As Label, ByVal lblPrice As Label)
-        W.W.SetRyokinLabels(ryokinNo, lblName, lblPrice)
+        W.CommonModule.SetRyokinLabels(ryokinNo, lblName, lblPrice)
     End Sub
 
     Private Sub setRyokinName(ByVal ryokinNo As String, ByVal lblName As Label, ByVal lblPrice As Label)
-        W.W.SetRyokinLabels(ryokinNo, lblName, lblPrice)
+        W.CommonModule.SetRyokinLabels(ryokinNo, lblName, lblPrice)
     End Sub
 
     ''' <summary>
@@ -246,7 +246,7 @@ Partial Public Class DialogPvntAntibodyExam
     End Function
 
     Private Function strLenByte(ByVal value As String) As Integer
-        Return W.W.GetLenBByTextBox(value)
+        Return W.CommonModule.GetLenBByTextBox(value)
     End Function
 
 #End Region

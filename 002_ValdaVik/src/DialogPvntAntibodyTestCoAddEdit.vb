@@ -25,13 +25,13 @@ Public Class DialogPvntAntibodyTestCoAddEdit
 
         AddHandler tbx_name.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_name.Leave, AddressOf ChangeControlBackColor_Leave
-        AddHandler tbx_name.KeyPress, AddressOf W.W.InputControlKeyPress
+        AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.InputControlKeyPress
         AddHandler tbx_name.TextChanged, AddressOf TextBoxTextChangedCheck
         tbx_name.ImeMode = ImeMode.Hiragana
 
         AddHandler tbx_type.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_type.Leave, AddressOf ChangeControlBackColor_Leave
-        AddHandler tbx_type.KeyPress, AddressOf W.W.InputControlKeyPress
+        AddHandler tbx_type.KeyPress, AddressOf W.CommonModule.InputControlKeyPress
         AddHandler tbx_type.TextChanged, AddressOf TextBoxTextChangedCheck
         tbx_type.ImeMode = ImeMode.Hiragana
 

@@ -9,7 +9,7 @@ Partial Public Class DialogPvntFilariaAddEdit
     '*******************************************************************************
     Private Sub tbx_ryokin_no_TextChanged(sender As Object, e As EventArgs)
         InitRyokin()
-        W.W.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
+        W.CommonModule.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
     End Sub
 
     '*******************************************************************************

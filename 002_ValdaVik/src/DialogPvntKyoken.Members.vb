@@ -1,4 +1,4 @@
-' DialogPvntKyoken: the SQL, column names and texts it uses, the connection, W.W's helpers and
+' DialogPvntKyoken: the SQL, column names and texts it uses, the connection, W.CommonModule's helpers and
 ' the SQL that writes the rabies list back (values as parameters).
 Imports System.Text
 
@@ -44,11 +44,11 @@ Partial Public Class DialogPvntKyoken
     End Property
 
     ''' <summary>
-    ''' 共通処理 (W.W) の別名
+    ''' 共通処理 (W.CommonModule) の別名
     ''' </summary>
     Private NotInheritable Class ALTALIO7系共通関数
         Friend Shared Sub EraseNotice()
-            W.W.EraseNotice()
+            W.CommonModule.EraseNotice()
         End Sub
     End Class
 

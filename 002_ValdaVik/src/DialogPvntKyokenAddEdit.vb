@@ -23,13 +23,13 @@ Public Class DialogPvntKyokenAddEdit
 
         AddHandler tbx_name.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_name.Leave, AddressOf ChangeControlBackColor_Leave
-        AddHandler tbx_name.KeyPress, AddressOf W.W.InputControlKeyPress
+        AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.InputControlKeyPress
         AddHandler tbx_name.TextChanged, AddressOf TextBoxTextChangedCheck
         tbx_name.ImeMode = Windows.Forms.ImeMode.Hiragana
 
         AddHandler tbx_ryaku.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_ryaku.Leave, AddressOf ChangeControlBackColor_Leave
-        AddHandler tbx_ryaku.KeyPress, AddressOf W.W.InputControlKeyPress
+        AddHandler tbx_ryaku.KeyPress, AddressOf W.CommonModule.InputControlKeyPress
         AddHandler tbx_ryaku.TextChanged, AddressOf TextBoxTextChangedCheck
         tbx_ryaku.ImeMode = Windows.Forms.ImeMode.Hiragana
 

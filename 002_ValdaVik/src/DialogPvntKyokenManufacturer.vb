@@ -17,8 +17,8 @@ Public Class DialogPvntKyokenManufacturer
 
         Try
 
-            W.W.SetC1FlexGridBase(c1fg)
-            W.W.SetC1RowGlyph(c1fg)
+            W.CommonModule.SetC1FlexGridBase(c1fg)
+            W.CommonModule.SetC1RowGlyph(c1fg)
 
             Using cn As New SqlConnection(ad.W)
                 cn.Open()
@@ -44,7 +44,7 @@ Public Class DialogPvntKyokenManufacturer
 
     Private Sub btn_ok_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If MessageBox.Show(ap.boi, ap.bck, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             Try
                 Dim sb1 As New StringBuilder
@@ -97,7 +97,7 @@ Public Class DialogPvntKyokenManufacturer
 
 
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         ' The confirmation shows only when an add, edit or delete has set modified.
         If modified Then
             If MessageBox.Show(ap.Ο, ap.bci, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
@@ -153,13 +153,13 @@ Public Class DialogPvntKyokenManufacturer
 
     Private Sub btn_add_item_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         Using dia As New DialogPvntKyokenManufacturerAddEdit(dt, Nothing)
             If dia.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
                 displayData()
                 c1fg.Row = c1fg.Rows.Count - 1
-                W.W.ShowNotice(ap.boh, Me)
+                W.CommonModule.ShowNotice(ap.boh, Me)
                 modified = True
             End If
         End Using
@@ -168,7 +168,7 @@ Public Class DialogPvntKyokenManufacturer
 
     Private Sub btn_edit_item_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim i As Integer = c1fg.Row
 
@@ -184,7 +184,7 @@ Public Class DialogPvntKyokenManufacturer
             If dia.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 displayData()
                 c1fg.Row = i
-                W.W.ShowNotice(ap.bog, Me)
+                W.CommonModule.ShowNotice(ap.bog, Me)
                 modified = True
             End If
         End Using
@@ -193,7 +193,7 @@ Public Class DialogPvntKyokenManufacturer
 
     Private Sub btn_delete_item_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_delete_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If c1fg.Row < c1fg.Rows.Fixed Then
             MessageBox.Show(ap.bnz, ap.boa, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -216,9 +216,9 @@ Public Class DialogPvntKyokenManufacturer
             ' row afterwards.
             Dim rowNap As Integer = c1fg.Row
             displayData()
-            W.W.SelectNearRow(rowNap, c1fg)
+            W.CommonModule.SelectNearRow(rowNap, c1fg)
 
-            W.W.ShowNotice(ap.bod, Me)
+            W.CommonModule.ShowNotice(ap.bod, Me)
             modified = True
         End If
     End Sub

@@ -9,8 +9,8 @@ Public Class DialogPvntKyokenPostpone
     Private Sub DialogPvntKyokenPostpone_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             'Grid初期処理
-            W.W.SetC1FlexGridBase(c1fg)
-            W.W.SetC1RowGlyph(c1fg)
+            W.CommonModule.SetC1FlexGridBase(c1fg)
+            W.CommonModule.SetC1RowGlyph(c1fg)
 
             'Gridへデータセット
             '-----------------------------------------------------------------------------
@@ -45,7 +45,7 @@ Public Class DialogPvntKyokenPostpone
 
 #Region "Ok"
     Private Sub btn_ok_Click(sender As System.Object, e As System.EventArgs) Handles btn_ok.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '確認メッセージ
         If MessageBox.Show(W.ap.bcj(), W.ap.bck(), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -125,7 +125,7 @@ Public Class DialogPvntKyokenPostpone
 
 #Region ""
     Private Sub btn_cancel_Click(sender As System.Object, e As System.EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '確認メッセージ
         '----------------------------------------------------------------
@@ -196,7 +196,7 @@ Public Class DialogPvntKyokenPostpone
 
 #Region "Add"
     Private Sub btn_add_item_Click(sender As System.Object, e As System.EventArgs) Handles btn_add_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '項目追加画面に遷移
         '-------------------------------------------------------------------------
@@ -210,7 +210,7 @@ Public Class DialogPvntKyokenPostpone
                 ' The last grid row is selected after an add.
                 c1fg.Row = c1fg.Rows.Count - 1
 
-                W.W.ShowNotice(W.ap.kiz(), Me)
+                W.CommonModule.ShowNotice(W.ap.kiz(), Me)
 
                 is_modify = True
             End If
@@ -221,7 +221,7 @@ Public Class DialogPvntKyokenPostpone
 
 #Region "Edit"
     Private Sub btn_edit_item_Click(sender As System.Object, e As System.EventArgs) Handles btn_edit_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim selected_row As Integer = c1fg.Row
         '先頭行選択時は修正できない
@@ -250,7 +250,7 @@ Public Class DialogPvntKyokenPostpone
                 ' The previous row index is restored, since an edit does not change the row count.
                 c1fg.Row = selected_row
                 '修正
-                W.W.ShowNotice(W.ap.kiy(), Me)
+                W.CommonModule.ShowNotice(W.ap.kiy(), Me)
                 is_modify = True
             End If
         End Using
@@ -260,7 +260,7 @@ Public Class DialogPvntKyokenPostpone
 
 #Region "Del"
     Private Sub btn_delete_item_Click(sender As Object, e As System.EventArgs) Handles btn_delete_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '先頭行選択時は修正できない
         If c1fg.Row < c1fg.Rows.Fixed Then
@@ -292,8 +292,8 @@ Public Class DialogPvntKyokenPostpone
             Dim current As Integer = c1fg.Row
             detail_reload()
 
-            W.W.SelectNearRow(current, c1fg)
-            W.W.ShowNotice(W.ap.kiv(), Me)
+            W.CommonModule.SelectNearRow(current, c1fg)
+            W.CommonModule.ShowNotice(W.ap.kiv(), Me)
 
             is_modify = True
         End If

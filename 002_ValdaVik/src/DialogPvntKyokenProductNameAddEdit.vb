@@ -20,7 +20,7 @@ Public Class DialogPvntKyokenProductNameAddEdit
 
         AddHandler tbx_product_name.Enter, AddressOf ChangeControlBackColor_Enter
         AddHandler tbx_product_name.Leave, AddressOf ChangeControlBackColor_Leave
-        AddHandler tbx_product_name.KeyPress, AddressOf W.W.InputControlKeyPress
+        AddHandler tbx_product_name.KeyPress, AddressOf W.CommonModule.InputControlKeyPress
         AddHandler tbx_product_name.TextChanged, AddressOf TextBoxTextChangedCheck
         tbx_product_name.ImeMode = ImeMode.Hiragana
 

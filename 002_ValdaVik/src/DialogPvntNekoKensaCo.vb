@@ -16,8 +16,8 @@ Public Class DialogPvntNekoKensaCo
             If Not adapter Is Nothing Then adapter.Dispose()
         End Try
 
-        W.W.SetC1FlexGridBase(Me.c1fg_neko_kensa_co)
-        W.W.SetC1RowGlyph(Me.c1fg_neko_kensa_co)
+        W.CommonModule.SetC1FlexGridBase(Me.c1fg_neko_kensa_co)
+        W.CommonModule.SetC1RowGlyph(Me.c1fg_neko_kensa_co)
 
         Me.c1fg_neko_kensa_co.Rows(0).Height = 20
         Me.c1fg_neko_kensa_co.Rows.DefaultSize = 50
@@ -36,7 +36,7 @@ Public Class DialogPvntNekoKensaCo
     End Sub
 
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If MessageBox.Show(ap.OK上書き保存します, ap.上書き保存, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             If Save() Then
                 Me.DialogResult = DialogResult.OK
@@ -45,7 +45,7 @@ Public Class DialogPvntNekoKensaCo
     End Sub
 
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If is_edit_mode_ = False OrElse MessageBox.Show(ap.Ω編集を破棄しますか, ap.バツイチ編集を破棄する, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             Me.DialogResult = DialogResult.Cancel
         End If
@@ -71,17 +71,17 @@ Public Class DialogPvntNekoKensaCo
     End Sub
 
     Private Sub btn_add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If New DialogPvntNekoKensaCoAddEdit(Me.dt, Nothing).ShowDialog(Me) = DialogResult.OK Then
             Refresh_()
             Me.c1fg_neko_kensa_co.Row = Me.c1fg_neko_kensa_co.Rows.Count - 1
-            W.W.ShowNotice(ap.登録_, Me)
+            W.CommonModule.ShowNotice(ap.登録_, Me)
             is_edit_mode_ = True
         End If
     End Sub
 
     Private Sub btn_edit_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If Me.c1fg_neko_kensa_co.Row < Me.c1fg_neko_kensa_co.Rows.Fixed Then
             MessageBox.Show(ap.選択し操作を実行してください, ap.確認, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -92,13 +92,13 @@ Public Class DialogPvntNekoKensaCo
         If New DialogPvntNekoKensaCoAddEdit(Me.dt, row).ShowDialog(Me) = DialogResult.OK Then
             Refresh_()
             Me.c1fg_neko_kensa_co.Row = Me.c1fg_neko_kensa_co.FindRow(row(ap.印字順), Me.c1fg_neko_kensa_co.Rows.Fixed, Me.c1fg_neko_kensa_co.Cols(ap.印字順).Index, True)
-            W.W.ShowNotice(ap.更新_, Me)
+            W.CommonModule.ShowNotice(ap.更新_, Me)
             is_edit_mode_ = True
         End If
     End Sub
 
     Private Sub btn_delete_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With Me.c1fg_neko_kensa_co
             If .Row < .Rows.Fixed Then
@@ -122,9 +122,9 @@ Public Class DialogPvntNekoKensaCo
 
                 Dim pre_row As Integer = .Row
                 Refresh_()
-                W.W.SelectNearRow(pre_row, Me.c1fg_neko_kensa_co)
+                W.CommonModule.SelectNearRow(pre_row, Me.c1fg_neko_kensa_co)
 
-                W.W.ShowNotice(ap.delete_ + CStr(.Item(.Row, ap.一般名_col_)) + ap.を削除しました, Me)
+                W.CommonModule.ShowNotice(ap.delete_ + CStr(.Item(.Row, ap.一般名_col_)) + ap.を削除しました, Me)
                 is_edit_mode_ = True
             End If
         End With

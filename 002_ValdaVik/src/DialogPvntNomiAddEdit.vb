@@ -23,7 +23,7 @@ Public Class DialogPvntNomiAddEdit
 
         AddHandler tbx_name.Enter, AddressOf W.ChangeControlBackColor_Enter
         AddHandler tbx_name.Leave, AddressOf W.ChangeControlBackColor_Leave
-        AddHandler tbx_name.KeyPress, AddressOf W.W.InputControlKeyPress
+        AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.InputControlKeyPress
         AddHandler tbx_name.TextChanged, AddressOf W.TextBoxTextChangedCheck
         tbx_name.ImeMode = ImeMode.Hiragana
 
@@ -44,7 +44,7 @@ Public Class DialogPvntNomiAddEdit
 
     '料金番号が変更された
     Private Sub tbx_ryokin_no_TextChanged(sender As Object, e As EventArgs) Handles tbx_ryokin_no.TextChanged
-        Call W.W.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
+        Call W.CommonModule.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
     End Sub
 
     '確定

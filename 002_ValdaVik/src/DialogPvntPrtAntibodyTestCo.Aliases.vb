@@ -1,4 +1,4 @@
-' DialogPvntPrtAntibodyTestCo: the comment table, the connection W.ad.W and W.W's grid and notice helpers under the
+' DialogPvntPrtAntibodyTestCo: the comment table, the connection W.ad.W and W.CommonModule's grid and notice helpers under the
 ' names its pieces use.
 Partial Public Class DialogPvntPrtAntibodyTestCo
 
@@ -17,23 +17,23 @@ Partial Public Class DialogPvntPrtAntibodyTestCo
     End Property
 
     ''' <summary>
-    ''' 共通処理 (W.W) の別名
+    ''' 共通処理 (W.CommonModule) の別名
     ''' </summary>
     Private NotInheritable Class UiUtil
         Friend Shared Sub SetC1FlexGridBase(ByVal flex As C1.Win.C1FlexGrid.C1FlexGrid)
-            W.W.SetC1FlexGridBase(flex)
+            W.CommonModule.SetC1FlexGridBase(flex)
         End Sub
         Friend Shared Sub SetC1RowGlyph(ByVal flex As C1.Win.C1FlexGrid.C1FlexGrid)
-            W.W.SetC1RowGlyph(flex)
+            W.CommonModule.SetC1RowGlyph(flex)
         End Sub
         Friend Shared Sub SelectNearRow(ByVal idx As Integer, ByVal flex As C1.Win.C1FlexGrid.C1FlexGrid)
-            W.W.SelectNearRow(idx, flex)
+            W.CommonModule.SelectNearRow(idx, flex)
         End Sub
         Friend Shared Sub EraseNotice()
-            W.W.EraseNotice()
+            W.CommonModule.EraseNotice()
         End Sub
         Friend Shared Sub ShowNotice(ByVal msg As String, ByVal parent As Form)
-            W.W.ShowNotice(msg, parent)
+            W.CommonModule.ShowNotice(msg, parent)
         End Sub
     End Class
 

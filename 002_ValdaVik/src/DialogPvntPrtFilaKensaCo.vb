@@ -23,10 +23,10 @@ Public Class DialogPvntPrtFilaKensaCo
         'VBの場合はC1FlexGridの型が合わないため、ここで再設定を行う
 
         Dim c1fg_fila_kensa_co_tmp As C1.Win.C1FlexGrid.C1FlexGrid = c1fg_fila_kensa_co
-        W.W.SetC1FlexGridBase(c1fg_fila_kensa_co_tmp)
+        W.CommonModule.SetC1FlexGridBase(c1fg_fila_kensa_co_tmp)
         c1fg_fila_kensa_co = c1fg_fila_kensa_co_tmp
 
-        W.W.SetC1RowGlyph(c1fg_fila_kensa_co)
+        W.CommonModule.SetC1RowGlyph(c1fg_fila_kensa_co)
         c1fg_fila_kensa_co.Rows(0).Height = 20
         ' This is set before DisplayGrid so that the data rows it adds take this height.
         c1fg_fila_kensa_co.Rows.DefaultSize = 50
@@ -48,7 +48,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub DialogFilaKensaCo_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '①確認メッセージ
         If MessageBox.Show(ap.jfs, ap.bck, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -66,7 +66,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub DialogFilaKensaCo_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' Confirmation is asked only once something has changed.
         If frm_edited = False _
@@ -104,7 +104,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub btn_add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         'ダイアログを開く
 
@@ -115,7 +115,7 @@ Public Class DialogPvntPrtFilaKensaCo
             ' The new item is expected to sort last.
             c1fg_fila_kensa_co.Row = c1fg_fila_kensa_co.Rows.Count - 1
 
-            W.W.ShowNotice(ap.bfa, Me)
+            W.CommonModule.ShowNotice(ap.bfa, Me)
 
             frm_edited = True
 
@@ -125,7 +125,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub btn_edit_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         'ダイアログを開く
         If c1fg_fila_kensa_co.Row < c1fg_fila_kensa_co.Rows.Fixed Then
@@ -144,7 +144,7 @@ Public Class DialogPvntPrtFilaKensaCo
             ' changed.
             c1fg_fila_kensa_co.Row = c1fg_fila_kensa_co.FindRow(result_Row(ap.ixx), c1fg_fila_kensa_co.Rows.Fixed, c1fg_fila_kensa_co.Cols(ap.ixx).Index, True)
 
-            W.W.ShowNotice(ap.bez, Me)
+            W.CommonModule.ShowNotice(ap.bez, Me)
 
             frm_edited = True
 
@@ -154,7 +154,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub btn_delete_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_fila_kensa_co
 
@@ -189,9 +189,9 @@ Public Class DialogPvntPrtFilaKensaCo
                 ' nearby row.
                 Dim tmp_row As Integer = .Row
                 DisplayGrid()
-                W.W.SelectNearRow(tmp_row, c1fg_fila_kensa_co)
+                W.CommonModule.SelectNearRow(tmp_row, c1fg_fila_kensa_co)
 
-                W.W.ShowNotice(ap.bes & work_name & ap.bew, Me)
+                W.CommonModule.ShowNotice(ap.bes & work_name & ap.bew, Me)
 
                 frm_edited = True
 

@@ -96,7 +96,7 @@ Partial Class DialogPvntPrtStyle
         Friend Const SET_FORMAT_4 As String = ", {0} = '{1}{2}{3}{4}'"
 
         Friend Shared Function [Select](strTable As String) As String
-            Return W.W.SQL_SELECT_ALL & strTable
+            Return W.CommonModule.SQL_SELECT_ALL & strTable
         End Function
 
         Friend Shared Function Update(strTable As String) As String

@@ -29,7 +29,7 @@ Partial Public Class DialogPvntVacChk
     '******************************************************************************
     Private Sub tbx_ryokin_no_TextChanged(sender As Object, e As EventArgs)
         Call reset_ryokin_val()
-        Call W.W.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
+        Call W.CommonModule.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
     End Sub
 
     '******************************************************************************

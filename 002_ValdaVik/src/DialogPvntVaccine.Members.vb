@@ -8,7 +8,7 @@ Partial Public Class DialogPvntVaccine
 #Region "定数"
 
     'SQL
-    Private Const SQL_SELECT_ALL_FROM As String = W.W.SQL_SELECT_ALL
+    Private Const SQL_SELECT_ALL_FROM As String = W.CommonModule.SQL_SELECT_ALL
     Private Const SQL_INSERT_INTO As String = "INSERT INTO "
     Private Const SQL_VALUES As String = ") VALUES ("
     Private Const SQL_COMMA As String = ", "

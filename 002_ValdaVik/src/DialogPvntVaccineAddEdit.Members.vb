@@ -46,7 +46,7 @@ Partial Public Class DialogPvntVaccineAddEdit
     ''' </summary>
     Private Sub tbx_ryokin_no_TextChanged(sender As Object, e As EventArgs) Handles tbx_ryokin_no.TextChanged
         Initialize_RecodLabel_Ryokin()
-        W.W.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
+        W.CommonModule.SetRyokinLabels(tbx_ryokin_no.Text, lbl_ryokin_name, lbl_ryokin_price)
     End Sub
 
     ''' <summary>

@@ -36,8 +36,8 @@ Partial Public Class DialogReserveLabel
         End Using
 
         '一覧設定
-        W.W.SetC1FlexGridBase(c1fg_rsvlbl)
-        W.W.SetC1RowGlyph(c1fg_rsvlbl)
+        W.CommonModule.SetC1FlexGridBase(c1fg_rsvlbl)
+        W.CommonModule.SetC1RowGlyph(c1fg_rsvlbl)
 
         c1fg_rsvlbl_Show()
     End Sub
@@ -45,7 +45,7 @@ Partial Public Class DialogReserveLabel
 
 #Region "OKボタン"
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         ' The default button is No, so pressing Enter does not save.
         If MessageBox.Show("現在の設定で保存を行います。よろしいですか？", "保存処理", MessageBoxButtons.YesNo,
                             MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -60,7 +60,7 @@ Partial Public Class DialogReserveLabel
 
 #Region "キャンセルボタン"
     Private Sub btn_cancel_Click(sender As Object, e As EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         ' A drag reorder does not set this flag, so only add, edit or delete trigger the prompt.
         If is_change_reserve Then
             If MessageBox.Show("保存されていない変更があります。よろしいですか？", "キャンセル処理", MessageBoxButtons.YesNo, _
@@ -104,7 +104,7 @@ Partial Public Class DialogReserveLabel
 
         If New DialogReserveLabelAddEdit(dt_Reserve, Nothing).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-            W.W.ShowNotice("予約ラベルを追加しました。", Me)
+            W.CommonModule.ShowNotice("予約ラベルを追加しました。", Me)
 
             c1fg_rsvlbl_Show()
             c1fg_rsvlbl.Row = c1fg_rsvlbl.Rows.Count - 1
@@ -127,7 +127,7 @@ Partial Public Class DialogReserveLabel
 
             If New DialogReserveLabelAddEdit(dt_Reserve, dr_rsvlbl).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-                W.W.ShowNotice("予約ラベルを編集しました。", Me)
+                W.CommonModule.ShowNotice("予約ラベルを編集しました。", Me)
 
                 ' The grid is rebuilt below, so the row index is restored rather than the label
                 ' itself.
@@ -147,7 +147,7 @@ Partial Public Class DialogReserveLabel
 
 #Region "予約ラベルマスタ 削除ボタンクリック"
     Private Sub btn_rsvlbl_delete_Click(sender As Object, e As EventArgs) Handles btn_rsvlbl_delete.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_rsvlbl
 
@@ -181,9 +181,9 @@ Partial Public Class DialogReserveLabel
 
                 c1fg_rsvlbl_Show()
 
-                W.W.SelectNearRow(now_row, c1fg_rsvlbl)
+                W.CommonModule.SelectNearRow(now_row, c1fg_rsvlbl)
 
-                W.W.ShowNotice("「" + rsvlbl_name + "」を削除しました。", Me)
+                W.CommonModule.ShowNotice("「" + rsvlbl_name + "」を削除しました。", Me)
 
                 is_change_reserve = True
 

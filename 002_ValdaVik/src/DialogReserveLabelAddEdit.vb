@@ -33,10 +33,10 @@ Public Class DialogReserveLabelAddEdit
         End If
         pnl_rsvlbl_color.BackColor = If(cl_no = 0, Color.White, Color.FromArgb(cl_no))
 
-        AddHandler tbx_rsvlbl_name.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_rsvlbl_name.Enter, AddressOf W.W.SelectText
-        AddHandler tbx_rsvlbl_name.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_rsvlbl_name.KeyPress, AddressOf W.W.TextBoxByteSizeLimit
+        AddHandler tbx_rsvlbl_name.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_rsvlbl_name.Enter, AddressOf W.CommonModule.SelectText
+        AddHandler tbx_rsvlbl_name.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_rsvlbl_name.KeyPress, AddressOf W.CommonModule.TextBoxByteSizeLimit
         tbx_rsvlbl_name.ImeMode = Windows.Forms.ImeMode.Hiragana
     End Sub
 

@@ -1,9 +1,9 @@
-' DialogRewriteOldChar: W.W's helpers and the old character's column name under the names its pieces use.
+' DialogRewriteOldChar: W.CommonModule's helpers and the old character's column name under the names its pieces use.
 Partial Public Class DialogRewriteOldChar
 
-    ''' <summary>共通処理 (W.W)</summary>
+    ''' <summary>共通処理 (W.CommonModule)</summary>
     Private NotInheritable Class s
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     ' fields: 旧文字の列名

@@ -13,25 +13,25 @@ Partial Class DialogRyokinCategoryEdit
     ''' 入力内容をサイズ (バイト数) に制限する
     ''' </summary>
     Private Sub tbx_category_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        W.W.TextBoxByteSizeLimit(sender, e)
+        W.CommonModule.TextBoxByteSizeLimit(sender, e)
     End Sub
 
-    ' 共通処理 (W.W)
+    ' 共通処理 (W.CommonModule)
     Private NotInheritable Class Common
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
 
         ''' <summary>
         ''' エンターキーは TAB にする
         ''' </summary>
         Friend Shared Sub KeyPressOnlyTabPlus(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-            Global.W.W.ati(sender, e)
+            Global.W.CommonModule.ati(sender, e)
         End Sub
 
         ''' <summary>
         ''' フォーカス取得時に全選択する
         ''' </summary>
         Friend Shared Sub TextBoxGotFocus(ByVal sender As Object, ByVal e As EventArgs)
-            Global.W.W.SelectAll(sender, e)
+            Global.W.CommonModule.SelectAll(sender, e)
         End Sub
     End Class
 

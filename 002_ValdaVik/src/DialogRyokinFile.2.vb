@@ -85,7 +85,7 @@ Partial Public Class DialogRyokinFile
         End If
 
         If labels.Count > 0 Then
-            W.W.BlinkLabel(labels)
+            W.CommonModule.BlinkLabel(labels)
             Return False
         End If
 
@@ -102,7 +102,7 @@ Partial Public Class DialogRyokinFile
             .FileName = String.Concat(RYOKIN_FILENAME, _
                                       If(Me.rbtn_export_range_all.Checked, _
                                          RYOKIN_FILENAME_ALL, _
-                                         W.W.GetFilename_TrimUnusableStr(category_tag)))
+                                         W.CommonModule.GetFilename_TrimUnusableStr(category_tag)))
             If Me.rbtn_export_csv.Checked Then
                 .Filter = RYOKIN_CSV_FILTER
                 .DefaultExt = RYOKIN_CSV_EXT
@@ -142,13 +142,13 @@ Partial Public Class DialogRyokinFile
                     If UnderhandWriteSTFile(.FileName, tmp_dt_ryokin) Then
                         success_exporting = True
 
-                        W.W.ShowNotice(MSG_KIND_FILE_OUTPUT_SUCCESS, Me)
+                        W.CommonModule.ShowNotice(MSG_KIND_FILE_OUTPUT_SUCCESS, Me)
                     End If
                 ElseIf Me.rbtn_export_xls.Checked Then
                     If UnderhandWriteSTFileXLS(.FileName, tmp_dt_ryokin) Then
                         success_exporting = True
 
-                        W.W.ShowNotice(MSG_KIND_FILE_OUTPUT_XL_SUCCESS, Me)
+                        W.CommonModule.ShowNotice(MSG_KIND_FILE_OUTPUT_XL_SUCCESS, Me)
                     End If
                 End If
 

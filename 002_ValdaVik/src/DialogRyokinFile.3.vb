@@ -56,7 +56,7 @@ Partial Public Class DialogRyokinFile
                         Exit Sub
                     End If
 
-                    Global.W.W.ShowNotice(ap.ezs, Me)
+                    Global.W.CommonModule.ShowNotice(ap.ezs, Me)
 
                 ElseIf rbtn_import_xls.Checked Then
 
@@ -65,7 +65,7 @@ Partial Public Class DialogRyokinFile
                         Exit Sub
                     End If
 
-                    Global.W.W.ShowNotice(ap.ezt, Me)
+                    Global.W.CommonModule.ShowNotice(ap.ezt, Me)
 
                 ElseIf rbtn_import_tabtxt.Checked Then
                     If Not apj(openFileDialog.FileName) Then
@@ -73,7 +73,7 @@ Partial Public Class DialogRyokinFile
                         Exit Sub
                     End If
 
-                    Global.W.W.ShowNotice(ap.ezu, Me)
+                    Global.W.CommonModule.ShowNotice(ap.ezu, Me)
                 End If
 
                 ' aoz is set before Close, so the caller reads True only after a successful
@@ -112,7 +112,7 @@ Partial Public Class DialogRyokinFile
 
         If masterLabels.Count > 0 Then
 
-            Global.W.W.BlinkLabel(masterLabels)
+            Global.W.CommonModule.BlinkLabel(masterLabels)
             Return False
         End If
 
@@ -298,11 +298,11 @@ Partial Public Class DialogRyokinFile
 
         ' The message names the first failing check in this order: numeric, then decimal places,
         ' then length. The row and the code are appended after it.
-        If Not IsNumeric(allcode) OrElse Global.W.W.HasDecimalPlace(allcode) OrElse allcode.Length <> 5 Then
+        If Not IsNumeric(allcode) OrElse Global.W.CommonModule.HasDecimalPlace(allcode) OrElse allcode.Length <> 5 Then
 
             If Not IsNumeric(allcode) Then
                 errorMsg = ap.eze
-            ElseIf Global.W.W.HasDecimalPlace(allcode) Then
+            ElseIf Global.W.CommonModule.HasDecimalPlace(allcode) Then
                 errorMsg = ap.ezf
             ElseIf allcode.Length <> 5 Then
                 errorMsg = ap.ezg
@@ -332,7 +332,7 @@ Partial Public Class DialogRyokinFile
     Private Function importFile_validateCsvName(ByVal value As String, ByRef errorMsg As String, ByVal row As Integer, ByVal colName As String) As Boolean
 
         ' Blank names pass; only the length as measured by atj is limited, to 60.
-        If Global.W.W.atj(value) > 60 Then
+        If Global.W.CommonModule.atj(value) > 60 Then
             errorMsg = ap.brn & colName & ap.brr & colName & ap.ezb & row + 1 & ap.brp & colName & ap.bow & value
             Return False
         End If

@@ -23,7 +23,7 @@ Partial Public Class DialogRyokinFile
             If text = "" Then
                 result = MSG_BLANK
             ElseIf text.Contains(MARK_PERCENT) Then
-                result = Utility.trimDelimitedWithDefault(text, PERCENT_DELIMITER, "")
+                result = CommonModule.trimDelimitedWithDefault(text, PERCENT_DELIMITER, "")
             Else
                 If IsNumeric(value) Then
                     Dim rate As Double = CDbl(value)
@@ -110,7 +110,7 @@ Partial Public Class DialogRyokinFile
             Return
         End If
 
-        If Utility.CanOpenFile(helpFilePath) Then
+        If CommonModule.CanOpenFile(helpFilePath) Then
             ' Process.Start opens the file with the application associated with its type.
             Process.Start(helpFilePath)
             Return
@@ -233,12 +233,12 @@ Partial Public Class DialogRyokinFile
                     org_notsu = If(sheet.GetCell(r, 10) Is Nothing, "", sheet.GetCell(r, 10).Text)
                     dst_notsu = If(sheet.GetCell(r, 11) Is Nothing, "", sheet.GetCell(r, 11).Text)
                     juchu_notsu = If(sheet.GetCell(r, 12) Is Nothing, "", sheet.GetCell(r, 12).Text)
-                    start_date = If(sheet.GetCell(r, 13) Is Nothing, "", Utility.FormatExcelToDate(sheet.GetCell(r, 13).Text, FORMAT_DATE7, MARK_PERCENT))
-                    end_date = If(sheet.GetCell(r, 14) Is Nothing, "", Utility.FormatExcelToDate(sheet.GetCell(r, 14).Text, FORMAT_DATE7, MARK_PERCENT))
+                    start_date = If(sheet.GetCell(r, 13) Is Nothing, "", CommonModule.FormatExcelToDate(sheet.GetCell(r, 13).Text, FORMAT_DATE7, MARK_PERCENT))
+                    end_date = If(sheet.GetCell(r, 14) Is Nothing, "", CommonModule.FormatExcelToDate(sheet.GetCell(r, 14).Text, FORMAT_DATE7, MARK_PERCENT))
                 ElseIf sheet.Columns.Count >= READ_COLUMN_COUNT Then
                     juchu_notsu = If(sheet.GetCell(r, 10) Is Nothing, "", sheet.GetCell(r, 10).Text)
-                    start_date = If(sheet.GetCell(r, 11) Is Nothing, "", Utility.FormatExcelToDate(sheet.GetCell(r, 11).Text, FORMAT_DATE7, MARK_PERCENT))
-                    end_date = If(sheet.GetCell(r, 12) Is Nothing, "", Utility.FormatExcelToDate(sheet.GetCell(r, 12).Text, FORMAT_DATE7, MARK_PERCENT))
+                    start_date = If(sheet.GetCell(r, 11) Is Nothing, "", CommonModule.FormatExcelToDate(sheet.GetCell(r, 11).Text, FORMAT_DATE7, MARK_PERCENT))
+                    end_date = If(sheet.GetCell(r, 12) Is Nothing, "", CommonModule.FormatExcelToDate(sheet.GetCell(r, 12).Text, FORMAT_DATE7, MARK_PERCENT))
                 End If
 
                 '全列が空欄の行は読み飛ばす。
@@ -276,14 +276,14 @@ Partial Public Class DialogRyokinFile
 
                     ' Delimited parts are stripped in this order before the numeric test, so a
                     ' code carrying these markers can still be treated as a number.
-                    hin_cd = Utility.trimDelimitedWithDefault(hin_cd, KEEP_WORD_DELIMITER, "")
-                    hin_cd = Utility.trimDelimitedWithDefault(hin_cd, SEPARATOR_BUNRUI_ZOKUSEI, "")
-                    hin_cd = Utility.trimDelimitedWithDefault(hin_cd, SEPARATOR_ZOKUSEI_VALUE, "")
+                    hin_cd = CommonModule.trimDelimitedWithDefault(hin_cd, KEEP_WORD_DELIMITER, "")
+                    hin_cd = CommonModule.trimDelimitedWithDefault(hin_cd, SEPARATOR_BUNRUI_ZOKUSEI, "")
+                    hin_cd = CommonModule.trimDelimitedWithDefault(hin_cd, SEPARATOR_ZOKUSEI_VALUE, "")
 
                     ' Codes that read as numbers are rounded half away from zero, so 12.5 becomes
                     ' 13 rather than the even 12.
-                    If Utility.IsNumericEx(hin_cd) AndAlso Utility.IsNumericEx(hin_cd, POINT_CHAR) Then
-                        hin_cd = Utility.convertStringToInteger(Utility.roundDouble(Utility.convertStringToDouble(hin_cd), MidpointRounding.AwayFromZero))
+                    If CommonModule.IsNumericEx(hin_cd) AndAlso CommonModule.IsNumericEx(hin_cd, POINT_CHAR) Then
+                        hin_cd = CommonModule.convertStringToInteger(CommonModule.roundDouble(CommonModule.convertStringToDouble(hin_cd), MidpointRounding.AwayFromZero))
                     End If
 
                     '読込データをデータインスタンスの最終行に追加

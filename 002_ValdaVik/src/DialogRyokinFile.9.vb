@@ -84,7 +84,7 @@ Partial Public Class DialogRyokinFile
 
     ''' <summary>文字列のバイト数 (Shift_JIS)</summary>
     Private Function cfGetByteLength(ByVal value As String) As Integer
-        Return W.W.GetLenBByTextBox(value)
+        Return W.CommonModule.GetLenBByTextBox(value)
     End Function
 
     ''' <summary>

@@ -40,7 +40,7 @@ Public Class DialogRyokinPrintSetting
             warn_list.Add(lbl_target_warn)
         End If
         If warn_list.Count > 0 Then
-            Call W.W.BlinkLabel(warn_list)
+            Call W.CommonModule.BlinkLabel(warn_list)
             Exit Sub
         End If
         ' Close only after the owner has printed, because it reads the settings from this dialog.

@@ -13,7 +13,7 @@ Private Sub DialogSpecEtcByAttending_Load(ByVal sender As System.Object, ByVal e
 
                 '-- SQL文の設定
                 Dim com As SqlClient.SqlCommand = con.CreateCommand()
-                com.CommandText = "SELECT " & W.W.COL_SPEC_ACCNT_NEW1 & " FROM " & MST_SPEC_ACCNT_SETTING
+                com.CommandText = "SELECT " & W.CommonModule.COL_SPEC_ACCNT_NEW1 & " FROM " & MST_SPEC_ACCNT_SETTING
 
                 If CBool(com.ExecuteScalar()) Then
                     rbtn_use.Checked = True
@@ -51,7 +51,7 @@ Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventA
 
                     '-- SQL文の設定
                     Dim com01 As SqlClient.SqlCommand = con.CreateCommand()
-                    com01.CommandText = "UPDATE " & MST_SPEC_ACCNT_SETTING & " SET " & W.W.COL_SPEC_ACCNT_NEW1 & " = @use"
+                    com01.CommandText = "UPDATE " & MST_SPEC_ACCNT_SETTING & " SET " & W.CommonModule.COL_SPEC_ACCNT_NEW1 & " = @use"
                     com01.Parameters.AddWithValue("@use", If(rbtn_use.Checked, 1, 0))
 
                     '-- SQL文を実行する

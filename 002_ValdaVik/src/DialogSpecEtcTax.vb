@@ -28,12 +28,12 @@ Public Class DialogSpecEtcTax
 
         'イベントセット
         'Enterにて背景変更
-        AddHandler Me.cbbx_taxtype.KeyPress, AddressOf W.W.ati
-        AddHandler Me.tbx_tax_rate.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler Me.tbx_tax_rate.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler Me.tbx_tax_rate.KeyPress, AddressOf W.W.InputControlNumeric
+        AddHandler Me.cbbx_taxtype.KeyPress, AddressOf W.CommonModule.ati
+        AddHandler Me.tbx_tax_rate.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler Me.tbx_tax_rate.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler Me.tbx_tax_rate.KeyPress, AddressOf W.CommonModule.InputControlNumeric
 
-        W.W.ati(Me.tbx_tax_rate)
+        W.CommonModule.ati(Me.tbx_tax_rate)
 
         'IMEを無効に
         Me.tbx_tax_rate.ImeMode = Windows.Forms.ImeMode.Disable
@@ -123,7 +123,7 @@ Public Class DialogSpecEtcTax
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
         'キー操作初期化
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '実行確認
         If MessageBox.Show(CStr(W.ap.ipa()), CStr(W.ap.bck()), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then

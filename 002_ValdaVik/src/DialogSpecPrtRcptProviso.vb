@@ -12,8 +12,8 @@ Public Class DialogSpecPrtRcptProviso
             da_proviso.Fill(_dt_proviso)
         End Using
 
-        W.W.SetC1FlexGridBase(c1fg_proviso)
-        W.W.SetC1RowGlyph(c1fg_proviso)
+        W.CommonModule.SetC1FlexGridBase(c1fg_proviso)
+        W.CommonModule.SetC1RowGlyph(c1fg_proviso)
 
         displayListing()
 
@@ -25,7 +25,7 @@ Public Class DialogSpecPrtRcptProviso
     End Sub
 
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' Button2 makes No the default, so pressing Enter does not save.
         If MessageBox.Show(W.ap.ior, W.ap.bck, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
@@ -40,7 +40,7 @@ Public Class DialogSpecPrtRcptProviso
     End Sub
 
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If _is_list_changed Then
             If MessageBox.Show(W.ap.Ο, W.ap.bci, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
@@ -100,11 +100,11 @@ Public Class DialogSpecPrtRcptProviso
     End Sub
 
     Private Sub btn_add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' The table is passed by reference, so the add/edit dialog changes it directly.
         If New DialogSpecPrtRcptProvisoAddEdit(_dt_proviso, Nothing).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(W.ap.ioq, Me)
+            W.CommonModule.ShowNotice(W.ap.ioq, Me)
             displayListing()
             c1fg_proviso.Row = c1fg_proviso.Rows.Count - 1
             _is_list_changed = True
@@ -112,7 +112,7 @@ Public Class DialogSpecPrtRcptProviso
     End Sub
 
     Private Sub btn_edit_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_proviso
             If .Row < .Rows.Fixed Then
@@ -123,7 +123,7 @@ Public Class DialogSpecPrtRcptProviso
             Dim item_no As Integer = CInt(.Item(.Row, W.ap.inx))
             Dim dr_edit As DataRow = _dt_proviso.Select(W.ap.ioo & item_no)(0)
             If New DialogSpecPrtRcptProvisoAddEdit(_dt_proviso, dr_edit).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                W.W.ShowNotice(W.ap.iop, Me)
+                W.CommonModule.ShowNotice(W.ap.iop, Me)
                 Dim row_no As Integer = .Row
                 displayListing()
                 .Row = row_no
@@ -133,7 +133,7 @@ Public Class DialogSpecPrtRcptProviso
     End Sub
 
     Private Sub btn_delete_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete_item.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_proviso
             If .Row < .Rows.Fixed Then
@@ -161,9 +161,9 @@ Public Class DialogSpecPrtRcptProviso
                 Dim row_no As Integer = .Row
                 displayListing()
                 ' The old index can be past the end after deleting the last row.
-                W.W.SelectNearRow(row_no, c1fg_proviso)
+                W.CommonModule.SelectNearRow(row_no, c1fg_proviso)
 
-                W.W.ShowNotice(W.ap.bes + proviso + W.ap.bew, Me)
+                W.CommonModule.ShowNotice(W.ap.bes + proviso + W.ap.bew, Me)
                 _is_list_changed = True
             End If
         End With

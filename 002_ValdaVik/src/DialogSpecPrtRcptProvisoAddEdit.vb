@@ -17,11 +17,11 @@ Public Class DialogSpecPrtRcptProvisoAddEdit
     ''' appears.
     ''' </summary>
     Private Sub DialogProviso_Shown(sender As Object, e As EventArgs) Handles Me.Load
-        AddHandler tbx_proviso.Enter, AddressOf Global.W.W.ChangeControlBackColor_Enter
-        AddHandler tbx_proviso.Enter, AddressOf Global.W.W.ath
-        AddHandler tbx_proviso.Leave, AddressOf Global.W.W.ChangeControlBackColor_Leave
-        AddHandler tbx_proviso.KeyPress, AddressOf Global.W.W.ati
-        AddHandler tbx_proviso.TextChanged, AddressOf Global.W.W.TextBoxTextChangedCheck
+        AddHandler tbx_proviso.Enter, AddressOf Global.W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_proviso.Enter, AddressOf Global.W.CommonModule.ath
+        AddHandler tbx_proviso.Leave, AddressOf Global.W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_proviso.KeyPress, AddressOf Global.W.CommonModule.ati
+        AddHandler tbx_proviso.TextChanged, AddressOf Global.W.CommonModule.TextBoxTextChangedCheck
         tbx_proviso.ImeMode = ImeMode.Hiragana
         If row_edit Is Nothing Then
             Me.Text = Global.W.ap.iob()

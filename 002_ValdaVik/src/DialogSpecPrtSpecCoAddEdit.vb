@@ -13,17 +13,17 @@ Public Class DialogSpecPrtSpecCoAddEdit
 
     Private Sub DialogSpecPrtSpecCoAddEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        AddHandler tbx_title.Enter, AddressOf CommonFunctions.ChangeControlBackColor_Enter
-        AddHandler tbx_title.Enter, AddressOf CommonFunctions.TextBox_Enter
-        AddHandler tbx_title.Leave, AddressOf CommonFunctions.ChangeControlBackColor_Leave
-        AddHandler tbx_title.KeyPress, AddressOf CommonFunctions.TextBox_KeyPress
-        AddHandler tbx_title.TextChanged, AddressOf CommonFunctions.TextBoxTextChangedCheck
+        AddHandler tbx_title.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_title.Enter, AddressOf CommonModule.SelectAll
+        AddHandler tbx_title.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_title.KeyPress, AddressOf CommonModule.TextBoxByteSizeLimit
+        AddHandler tbx_title.TextChanged, AddressOf CommonModule.TextBoxTextChangedCheck
         tbx_title.ImeMode = ImeMode.Hiragana
-        AddHandler tbx_comment.Enter, AddressOf CommonFunctions.ChangeControlBackColor_Enter
-        AddHandler tbx_comment.Enter, AddressOf CommonFunctions.TextBox_Enter
-        AddHandler tbx_comment.Leave, AddressOf CommonFunctions.ChangeControlBackColor_Leave
-        AddHandler tbx_comment.KeyPress, AddressOf CommonFunctions.TextBox_KeyPress
-        AddHandler tbx_comment.TextChanged, AddressOf CommonFunctions.TextBoxTextChangedCheck
+        AddHandler tbx_comment.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_comment.Enter, AddressOf CommonModule.SelectAll
+        AddHandler tbx_comment.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_comment.KeyPress, AddressOf CommonModule.TextBoxByteSizeLimit
+        AddHandler tbx_comment.TextChanged, AddressOf CommonModule.TextBoxTextChangedCheck
         tbx_comment.ImeMode = ImeMode.Hiragana
 
         If _row_spec_co Is Nothing Then

@@ -20,14 +20,14 @@ Partial Class DialogSpecPrtStyle
     ''' テキストボックスの全選択 (フォーカス取得)
     ''' </summary>
     Private Sub SetSelectText(ByVal sender As Object, ByVal e As EventArgs)
-        W.W.SelectText(sender, e)
+        W.CommonModule.SelectText(sender, e)
     End Sub
 
     ''' <summary>
     ''' 入力チェック: エンターキーで次のコントロールへ
     ''' </summary>
     Private Sub CheckInputStr(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        W.W.ati(sender, e)
+        W.CommonModule.ati(sender, e)
     End Sub
 
     ''' <summary>

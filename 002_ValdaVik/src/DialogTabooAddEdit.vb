@@ -45,11 +45,11 @@ Public Class DialogTabooAddEdit
         End If
 
         For Each tbx As TextBox In New TextBox() {tbx_set_code, tbx_name_char}
-            AddHandler tbx.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-            AddHandler tbx.Enter, AddressOf W.W.SelectText
-            AddHandler tbx.Leave, AddressOf W.W.ChangeControlBackColor_Leave
+            AddHandler tbx.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+            AddHandler tbx.Enter, AddressOf W.CommonModule.SelectText
+            AddHandler tbx.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
         Next
-        AddHandler tbx_set_code.KeyPress, AddressOf W.W.InputControlNumeric
+        AddHandler tbx_set_code.KeyPress, AddressOf W.CommonModule.InputControlNumeric
         tbx_set_code.ImeMode = Windows.Forms.ImeMode.Disable
     End Sub
 

@@ -144,7 +144,7 @@ Public Class FormCashDrawer
     Private Sub btn_ok_Click(ByVal sender As System.Object, e As System.EventArgs) Handles btn_ok.Click
 
         'メッセージクリア
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         '-------------------
         ' 保存確認メッセージ
@@ -152,25 +152,25 @@ Public Class FormCashDrawer
         Dim result As DialogResult = MessageBox.Show(MSG.confirm_save, MSG.confirm_save_title, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
         If result = System.Windows.Forms.DialogResult.OK Then
 
-            Utility.SetRegValue(REG.CashDrawer, REG.flag, CStr(If(rbtn_use.Checked, flag.True, flag.False)))
+            CommonModule.SetRegValue(REG.CashDrawer, REG.flag, CStr(If(rbtn_use.Checked, flag.True, flag.False)))
             '---------------
             ' フレームワーク選択の保存
             '---------------
             If rbtn_pc415.Checked Then
                 ' PC415, and the case where no model is chosen, both store flag.True. This matches
                 ' codename 1 written to the database below.
-                Utility.SetRegValue(REG.CashDrawer, REG.framework, flag.True)
+                CommonModule.SetRegValue(REG.CashDrawer, REG.framework, flag.True)
             Else
                 If rbtn_dsm36sus2.Checked Then
-                    Utility.SetRegValue(REG.CashDrawer, REG.framework, KBN_FRAMEWORK.FW_DSM_36SUS2)
+                    CommonModule.SetRegValue(REG.CashDrawer, REG.framework, KBN_FRAMEWORK.FW_DSM_36SUS2)
                 Else
-                    Utility.SetRegValue(REG.CashDrawer, REG.framework, flag.True)
+                    CommonModule.SetRegValue(REG.CashDrawer, REG.framework, flag.True)
                 End If
             End If
             If rbtn_pc415.Checked Then
                 ' The port is written only for PC415. For other models the previous registry value
                 ' is left as it was.
-                Utility.SetRegValue(REG.CashDrawer, REG.RedPC415SerialPort, port_no)
+                CommonModule.SetRegValue(REG.CashDrawer, REG.RedPC415SerialPort, port_no)
             End If
 
             '---------------
@@ -178,9 +178,9 @@ Public Class FormCashDrawer
             '---------------
             If (rbtn_use.Checked) AndAlso (rbtn_pc415.Checked) Then
                 ' The application port is cleared unless the drawer is used with PC415.
-                Utility.SetRegValue(REG.key_app, DB.REG_NAME_PORT_CASHDRAWER, port_no)
+                CommonModule.SetRegValue(REG.key_app, DB.REG_NAME_PORT_CASHDRAWER, port_no)
             Else
-                Utility.SetRegValue(REG.key_app, DB.REG_NAME_PORT_CASHDRAWER, "")
+                CommonModule.SetRegValue(REG.key_app, DB.REG_NAME_PORT_CASHDRAWER, "")
             End If
             '-------------------
             ' DBへの保存
@@ -355,7 +355,7 @@ Public Class FormCashDrawer
             Return
         Else
             ' 通信ポートの存在の確認
-            If Utility.GetAvailableSerialPort().Contains(port_no) Then
+            If CommonModule.GetAvailableSerialPort().Contains(port_no) Then
                 lbl_port_no.Text = port_no
                 lbl_port_no.ForeColor = Color.Black
                 Call setPortNotice(port_no, lbl_port_no)
@@ -388,10 +388,10 @@ Public Class FormCashDrawer
         End Try
 
         ' カスタマーディスプレイの通信ポート
-        Dim port_no_custdisp As String = Utility.GetRegValue(REG.ptr_app, DB.REG_NAME_PORT_CUSTDISP, "")
+        Dim port_no_custdisp As String = CommonModule.GetRegValue(REG.ptr_app, DB.REG_NAME_PORT_CUSTDISP, "")
         ' シリアルポイントの通信ポート
-        Dim port_no_serialpoint As String = Utility.GetRegValue(REG.key_app, DB.REG_NAME_PORT_ND1, "")
-        Dim port_no_serialpoint_nd2 As String = Utility.GetRegValue(REG.key_app, DB.REG_NAME_PORT_ND2, "")
+        Dim port_no_serialpoint As String = CommonModule.GetRegValue(REG.key_app, DB.REG_NAME_PORT_ND1, "")
+        Dim port_no_serialpoint_nd2 As String = CommonModule.GetRegValue(REG.key_app, DB.REG_NAME_PORT_ND2, "")
 
         ' Cases are tested in order and only the first match runs. A port that matches the
         ' customer display entry while that display is off gets no warning, and the serial point
@@ -406,7 +406,7 @@ Public Class FormCashDrawer
                 lbl_port_no_warn.Visible = True
             Case port_no_custdisp
                 ' カスタマーディスプレイを使用する場合のみ使用中通知
-                If Utility.GetRegValue(REG.ptr_app, REG.flag, flag.False) = flag.True Then
+                If CommonModule.GetRegValue(REG.ptr_app, REG.flag, flag.False) = flag.True Then
                     lbl_port_no_warn.Text = "カスタマーディスプレイで使用中です。"
                     lbl_port_no_warn.Visible = True
                 End If

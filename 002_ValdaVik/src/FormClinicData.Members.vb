@@ -294,7 +294,7 @@ Partial Class FormClinicData
     ''' 全件取得SQL
     ''' </summary>
     Private Shared Function setQuery(ByVal master As String, ByVal table As String) As String
-        Return Global.W.W.SQL_SELECT_ALL & master & table
+        Return Global.W.CommonModule.SQL_SELECT_ALL & master & table
     End Function
 
     ''' <summary>

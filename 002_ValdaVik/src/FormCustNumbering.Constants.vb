@@ -1,10 +1,10 @@
-' FormCustNumbering: the MST_GENERAL columns of the customer numbering setting, the connection W.ad.W and W.W's
+' FormCustNumbering: the MST_GENERAL columns of the customer numbering setting, the connection W.ad.W and W.CommonModule's
 ' messages under the names its pieces use.
 Partial Class FormCustNumbering
 
 
     Private NotInheritable Class MessageArea
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     Private NotInheritable Class ModConst

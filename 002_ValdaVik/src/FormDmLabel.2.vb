@@ -11,8 +11,8 @@ Partial Class FormDmLabel
         If fld Is Nothing Then
             Exit Sub
         End If
-        fld.Left = Global.W.W.MmToTwips(pt.X)
-        fld.Top = Global.W.W.MmToTwips(pt.Y)
+        fld.Left = Global.W.CommonModule.MmToTwips(pt.X)
+        fld.Top = Global.W.CommonModule.MmToTwips(pt.Y)
     End Sub
 
 End Class

@@ -380,7 +380,7 @@ Partial Public Class FormDmPostCard
             Return
         End If
 
-        Dim img = Global.W.W.GetImageDataBytes(ofd.FileName)
+        Dim img = Global.W.CommonModule.GetImageDataBytes(ofd.FileName)
         adn = img
 
         If adn IsNot Nothing Then
@@ -556,7 +556,7 @@ Partial Public Class FormDmPostCard
 
     ''' <summary>印刷ボタン押下時、設定画面を表示する</summary>
     Private Sub btn_print_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_print.Click
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
 
         ' adi is passed to the print-settings dialog, which is shown modally over this form.
         Dim frm As New DialogDmPrtSetting(adi)

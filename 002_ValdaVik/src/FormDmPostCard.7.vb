@@ -122,16 +122,16 @@ Partial Public Class FormDmPostCard
         End Sub
     End Class
 
-    ' 共通処理 (W.W)
+    ' 共通処理 (W.CommonModule)
     Private NotInheritable Class Common
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
 
         Friend Shared Function CreateBarcodeImage(ByVal code As String, ByVal addr As String, ByVal extra As String) As Image
             Return CustBarCode.GetCustBarCode(code, addr, extra)
         End Function
 
         Friend Shared Sub Control_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-            Global.W.W.txt_KeyPress(sender, e)
+            Global.W.CommonModule.txt_KeyPress(sender, e)
         End Sub
     End Class
 

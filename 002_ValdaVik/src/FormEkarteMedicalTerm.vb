@@ -19,10 +19,10 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles Me.Load
-        Call W.W.SetC1FlexGridBase(c1fg_cate_mid)
-        Call W.W.SetC1RowGlyph(c1fg_cate_mid)
-        Call W.W.SetC1FlexGridBase(c1fg_med_term)
-        Call W.W.SetC1RowGlyph(c1fg_med_term)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_cate_mid)
+        Call W.CommonModule.SetC1RowGlyph(c1fg_cate_mid)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_med_term)
+        Call W.CommonModule.SetC1RowGlyph(c1fg_med_term)
 
         ' When the temporary tables hold rows, the user chooses whether to resume from them. The
         ' answer decides both the title suffix and which tables are read below.
@@ -231,7 +231,7 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_cate_mid_add.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim dispid As Integer = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzj)
         Dim cateid As String = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzk)
@@ -476,7 +476,7 @@ Public Class FormEkarteMedicalTerm
     Private Sub ButtonAdd_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_add.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim dispid As Integer = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzj)
         Dim cateid As String = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzk)
@@ -500,7 +500,7 @@ Public Class FormEkarteMedicalTerm
     Private Sub ButtonEdit_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_edit.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' Edit needs a selected term; delete makes the same check.
         If c1fg_med_term.Row < c1fg_med_term.Rows.Fixed Then
@@ -542,7 +542,7 @@ Public Class FormEkarteMedicalTerm
                     If pos <> -1 Then
                         c1fg_med_term.Row = pos
                     Else
-                        Call W.W.SelectNearRow(rline, c1fg_med_term)
+                        Call W.CommonModule.SelectNearRow(rline, c1fg_med_term)
                     End If
                 End If
             End If
@@ -555,7 +555,7 @@ Public Class FormEkarteMedicalTerm
     Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_delete.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If c1fg_med_term.Row < c1fg_med_term.Rows.Fixed Then
             MessageBox.Show(W.ap.hzc, W.ap.bdk, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -631,7 +631,7 @@ Public Class FormEkarteMedicalTerm
 
                 Call Clear_cate_mid()
                 Call AddCateMidToC1fg(m_dispid)
-                W.W.SelectNearRow(new_focus_catemid_row, c1fg_cate_mid)
+                W.CommonModule.SelectNearRow(new_focus_catemid_row, c1fg_cate_mid)
                 Exit Sub
             End If
         Else
@@ -674,7 +674,7 @@ Public Class FormEkarteMedicalTerm
         ' The term grid is rebuilt and the row nearest the old position is selected.
         Dim curr_row As Integer = c1fg_med_term.Row
         Call ClearAndAddMedTermToC1fg(CInt(c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzj)), catemid)
-        W.W.SelectNearRow(curr_row, c1fg_med_term)
+        W.CommonModule.SelectNearRow(curr_row, c1fg_med_term)
         c1fg_med_term.Focus()
         isChanged = True
     End Sub

@@ -15,7 +15,7 @@ Partial Public Class FormEkartePrescription
     ''' 登録ボタン押下
     ''' </summary>
     Private Sub btn_commit_Click(sender As Object, e As EventArgs)
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If MessageBox.Show("登録してもよろしいですか？", My.Resources.INI_NOTICE, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
             If Me.SavePsData(True) Then
                 Me.ap_return_to_previous_form = False
@@ -29,7 +29,7 @@ Partial Public Class FormEkartePrescription
     ''' 一時保存ボタン押下
     ''' </summary>
     Private Sub btn_save_temp_Click(sender As Object, e As EventArgs)
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         If MessageBox.Show("一時保存してもよろしいですか？", My.Resources.INI_NOTICE, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
             If Me.SavePsData(False) Then
                 Me.ap_return_to_previous_form = True

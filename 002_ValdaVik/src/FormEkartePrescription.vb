@@ -75,9 +75,9 @@ Partial Public Class FormEkartePrescription
         End If
 
         '色の設定等、環境設定（必須）
-        W.W.SetC1FlexGridBase(Me.c1fg_ps)
+        W.CommonModule.SetC1FlexGridBase(Me.c1fg_ps)
         '該当カラムのアイコン設定
-        W.W.SetC1RowGlyph(Me.c1fg_ps)
+        W.CommonModule.SetC1RowGlyph(Me.c1fg_ps)
         'スタイルセット
         Me.c1fg_ps.Styles.Add(STYLE_G1).BackColor = W.ad.colorG1
         Me.c1fg_ps.Styles.Add(STYLE_WHITE).BackColor = Color.White
@@ -93,7 +93,7 @@ Partial Public Class FormEkartePrescription
     Private Sub Form_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
 
         'レジストリから列番号とソートタイプを復元 失敗時は考慮せずデフォルトに任せる
-        Dim reg_values As String() = Split(W.W.GetRegValue(My.Resources.REG_SECTION_GRID, REG_KEY1, My.Resources.SUFFIX_COL_ORDER), My.Resources.SYMBOL_DC_SEMICORON)
+        Dim reg_values As String() = Split(W.CommonModule.GetRegValue(My.Resources.REG_SECTION_GRID, REG_KEY1, My.Resources.SUFFIX_COL_ORDER), My.Resources.SYMBOL_DC_SEMICORON)
         If reg_values.Length >= 2 AndAlso IsNumeric(reg_values(0)) AndAlso IsNumeric(reg_values(1)) _
             AndAlso (CInt(reg_values(1)) >= 0 And CInt(reg_values(1)) <= 7) Then
 
@@ -190,7 +190,7 @@ Partial Public Class FormEkartePrescription
     Private Sub Btn_cancel_Click(sender As Object, e As EventArgs) Handles btn_cancel.Click
 
         '全てのメッセージを消す
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If Me.an_data_changed = True Then
             If MessageBox.Show(My.Resources.INI_Q_DISCARD_DATA_AND_EXIT, My.Resources.INI_NOTICE, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
@@ -210,7 +210,7 @@ Partial Public Class FormEkartePrescription
     Private Sub btn_add_Click(sender As Object, e As EventArgs) Handles btn_add.Click
 
         '全てのメッセージを消す
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '調剤の新規追加ダイアログ表示
         Dim form1 As DialogEkartePrescriptionAddEdit
@@ -226,7 +226,7 @@ Partial Public Class FormEkartePrescription
             target_ps_no = CInt(Me.am_dt_ps_data.Select(Nothing, My.Resources.SORT_PS_NO)(0).Item(My.Resources.INI_PS_NO))
             Me.c1fg_ps.Row = Me.c1fg_ps.FindRow(target_ps_no, Me.c1fg_ps.Rows.Fixed, Me.c1fg_ps.Cols.IndexOf(My.Resources.INI_PS_NO), True)
 
-            W.W.ShowNotice(My.Resources.NOTICE_ADDED, Me)
+            W.CommonModule.ShowNotice(My.Resources.NOTICE_ADDED, Me)
 
             Me.an_data_changed = True
         End If
@@ -239,7 +239,7 @@ Partial Public Class FormEkartePrescription
     Private Sub btn_edit_Click(sender As Object, e As EventArgs) Handles btn_edit.Click
 
         '全てのメッセージを消す
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If Me.c1fg_ps.Row < Me.c1fg_ps.Rows.Fixed Then
             MessageBox.Show(My.Resources.INI_P_CHOICE_ITEM_P_ASTERISK, My.Resources.INI_P_CHOISE_ITEM, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -283,7 +283,7 @@ Partial Public Class FormEkartePrescription
                 'グリッドの選択行をセット
                 Me.c1fg_ps.Row = Me.c1fg_ps.FindRow(target_ps_no, Me.c1fg_ps.Rows.Fixed, Me.c1fg_ps.Cols.IndexOf(My.Resources.INI_PS_NO), True)
 
-                W.W.ShowNotice(My.Resources.NOTICE_EDITED, Me)
+                W.CommonModule.ShowNotice(My.Resources.NOTICE_EDITED, Me)
 
                 Me.an_data_changed = True
             End If
@@ -300,7 +300,7 @@ Partial Public Class FormEkartePrescription
     Private Sub Btn_delete_Click(sender As Object, e As EventArgs) Handles btn_delete.Click
 
         '全てのメッセージを消す
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If Me.c1fg_ps.Row < Me.c1fg_ps.Rows.Fixed Then
             MessageBox.Show(My.Resources.INI_P_CHOICE_ITEM_P_ASTERISK, My.Resources.INI_P_CHOISE_ITEM, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -344,14 +344,14 @@ Partial Public Class FormEkartePrescription
                     Me.c1fg_ps.BeginUpdate()
 
                     'カーソルを旧行位置にセット
-                    W.W.SelectNearRow(target_row_index, Me.c1fg_ps)
+                    W.CommonModule.SelectNearRow(target_row_index, Me.c1fg_ps)
 
                     '表示位置を元戻し
                     Me.c1fg_ps.TopRow = target_top_index
 
                     Me.c1fg_ps.EndUpdate()
 
-                    W.W.ShowNotice(My.Resources.NOTICE_PRE_NAME_SPACE & pre_name & My.Resources.NOTICE_DELETED, Me)
+                    W.CommonModule.ShowNotice(My.Resources.NOTICE_PRE_NAME_SPACE & pre_name & My.Resources.NOTICE_DELETED, Me)
 
                     Me.an_data_changed = True
                 End If
@@ -398,7 +398,7 @@ Partial Public Class FormEkartePrescription
             Me.DispGridRows()
 
             'カーソルを旧行位置にセット
-            W.W.SelectNearRow(target_row_index, Me.c1fg_ps)
+            W.CommonModule.SelectNearRow(target_row_index, Me.c1fg_ps)
 
             '表示位置を元戻し
             Me.c1fg_ps.TopRow = target_top_index
@@ -476,7 +476,7 @@ Partial Public Class FormEkartePrescription
     Private Sub btn_file_io_Click(sender As System.Object, e As System.EventArgs) Handles btn_file_io.Click
 
         '全てのメッセージを消す
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '出力ダイアログ表示
         Dim form1 As DialogEkartePrescriptionFile
@@ -833,7 +833,7 @@ Partial Public Class FormEkartePrescription
 
                 'レジストリ保存処理 失敗は考慮せず、復元は失敗したらデフォルトの順序に任せる
                 reg_value = CStr(col_index) & My.Resources.SYMBOL_DC_SEMICORON & CStr(CInt(Me.aq_sort_type))
-                W.W.SetRegValue(My.Resources.REG_SECTION_GRID, REG_KEY1, reg_value)
+                W.CommonModule.SetRegValue(My.Resources.REG_SECTION_GRID, REG_KEY1, reg_value)
 
             End If
 

@@ -1,10 +1,10 @@
-' FormEtc: W.W's master reload and the table W.ad.MST_DEAD_LOST under the names its pieces use.
+' FormEtc: W.CommonModule's master reload and the table W.ad.MST_DEAD_LOST under the names its pieces use.
 Partial Class FormEtc
 
 
     Private NotInheritable Class PCK7control
         Friend NotInheritable Class FormConfig
-            Inherits Global.W.W
+            Inherits Global.W.CommonModule
             ''' <summary>
             ''' マスタ更新後の再読込 (ati と同じ)
             ''' </summary>

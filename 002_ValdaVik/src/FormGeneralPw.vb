@@ -49,10 +49,10 @@ Public Class FormGeneralPw
     ''' <param name="e"></param>
     Private Sub btn_pw_Click(sender As Object, e As EventArgs) Handles btn_pw.Click
         If New DialogGeneralPwSetting(dtPwInfo).ShowDialog(Me) = DialogResult.OK Then
-            MyGeneral.ShowNotice(Resource.GeneralPwMsg, Me)
+            CommonModule.ShowNotice(Resource.GeneralPwMsg, Me)
             ' Reload so dtPwInfo holds the newly saved, decrypted values.
             readAdminPwInfo()
-            FormMain.lbl_security_pw_state.Text = MyGeneral.pwStateDisplay()
+            FormMain.lbl_security_pw_state.Text = CommonModule.GetConvPw()
         End If
     End Sub
 
@@ -69,9 +69,9 @@ Public Class FormGeneralPw
         ' The admin password must be entered before the lock dialog opens.
         If New DialogPasswordInput(dtPwInfo, PwType.Admin).ShowDialog(Me) = DialogResult.OK Then
             If New DialogGeneralPwLockMenu(dtPwInfo).ShowDialog(Me) = DialogResult.OK Then
-                MyGeneral.ShowNotice(Resource.GeneralLockMenu, Me)
+                CommonModule.ShowNotice(Resource.GeneralLockMenu, Me)
                 readAdminPwInfo()
-                FormMain.lbl_security_pw_state.Text = MyGeneral.pwStateDisplay()
+                FormMain.lbl_security_pw_state.Text = CommonModule.GetConvPw()
             End If
         End If
     End Sub

@@ -1,5 +1,5 @@
 ' FormHospCard: the column names and texts, the message keys, the hidden table W.ap (Language), the connection,
-' tables, report folders and W.W's helpers under the names its pieces use.
+' tables, report folders and W.CommonModule's helpers under the names its pieces use.
 Partial Public Class FormHospCard
 
     ' WordConstHospCard: 診察券マスタの列名と追加する列の定義
@@ -344,13 +344,13 @@ Partial Public Class FormHospCard
         End Function
     End Class
 
-    ' CommonFunc, ImageUtil: 共通処理 (W.W) の別名
+    ' CommonFunc, ImageUtil: 共通処理 (W.CommonModule) の別名
     Private NotInheritable Class CommonFunc
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     Private NotInheritable Class ImageUtil
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
 End Class

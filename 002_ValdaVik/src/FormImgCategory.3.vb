@@ -13,7 +13,7 @@ Partial Public Class FormImgCategory
 
         ' Clear the previous notice first, so an old confirmation does not stay visible if this
         ' action is cancelled.
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_category
             If .Row < .Rows.Fixed Then
@@ -123,8 +123,8 @@ Partial Public Class FormImgCategory
 
                 Fg_Bind()
 
-                W.W.SelectNearRow(row, c1fg_category)
-                W.W.ShowNotice(BaseInfo.TEXT_D002 & cate_name & BaseInfo.TEXT_D004, Me)
+                W.CommonModule.SelectNearRow(row, c1fg_category)
+                W.CommonModule.ShowNotice(BaseInfo.TEXT_D002 & cate_name & BaseInfo.TEXT_D004, Me)
                 ' data_changed is set only after a confirmed change, never on cancel.
                 data_changed = True
             End If
@@ -329,7 +329,7 @@ Partial Public Class FormImgCategory
 #Region " 追加 "
     Private Sub btn_large_grp_add_Click(sender As Object, e As EventArgs) Handles btn_large_grp_add.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim catCd As Integer = CInt(c1fg_category.Item(c1fg_category.Row, COL_GrpCode))
         Dim cate_name As String = CStr(c1fg_category.Item(c1fg_category.Row, COL_GrpName))
@@ -338,7 +338,7 @@ Partial Public Class FormImgCategory
             New DialogImgLargeGrpAddEdit(dt_large_grp, cate_name, catCd).ShowDialog(Me)
 
         If ret = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(BaseInfo.TEXT_D001, Me)
+            W.CommonModule.ShowNotice(BaseInfo.TEXT_D001, Me)
             Bind_LargeGrp(catCd)
             ' After rebinding, the row with the highest display ID is selected and treated as the
             ' one the dialog just added. It then receives its first small group.
@@ -352,7 +352,7 @@ Partial Public Class FormImgCategory
 
 #Region " 編集 "
     Private Sub btn_large_grp_edit_Click(sender As Object, e As EventArgs) Handles btn_large_grp_edit.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim catCd As Integer = CInt(c1fg_category.Item(c1fg_category.Row, COL_GrpCode))
         Dim cate_name As String = CStr(c1fg_category.Item(c1fg_category.Row, COL_GrpName))
@@ -365,7 +365,7 @@ Partial Public Class FormImgCategory
         Dim ret As DialogResult = _
             New DialogImgLargeGrpAddEdit(dt_large_grp, cate_name, dr).ShowDialog(Me)
         If ret = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(BaseInfo.TEXT_D003, Me)
+            W.CommonModule.ShowNotice(BaseInfo.TEXT_D003, Me)
 
             ' Rebinding clears the grid, so the previous row index is restored afterwards.
             Dim old_row As Integer = c1fg_large_grp.Row
@@ -382,7 +382,7 @@ Partial Public Class FormImgCategory
 
 #Region " 削除 "
     Private Sub btn_large_grp_delete_Click(sender As Object, e As EventArgs) Handles btn_large_grp_delete.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_large_grp
             If .Row < .Rows.Fixed Then
@@ -451,9 +451,9 @@ Partial Public Class FormImgCategory
 
                 Bind_LargeGrp(cate_code)
 
-                W.W.SelectNearRow(row, c1fg_large_grp)
+                W.CommonModule.SelectNearRow(row, c1fg_large_grp)
 
-                W.W.ShowNotice(BaseInfo.TEXT_D002 & large_name & BaseInfo.TEXT_D004, Me)
+                W.CommonModule.ShowNotice(BaseInfo.TEXT_D002 & large_name & BaseInfo.TEXT_D004, Me)
                 data_changed = True
             End If
 
@@ -563,7 +563,7 @@ Partial Public Class FormImgCategory
 
     Private Sub btn_small_grp_add_Click(sender As Object, e As EventArgs) Handles btn_small_grp_add.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim cate_name As String = CStr(c1fg_category.Item(c1fg_category.Row, COL_GrpName))
         Dim large_name As String = CStr(c1fg_large_grp.Item(c1fg_large_grp.Row, SCol_LgName))
@@ -573,7 +573,7 @@ Partial Public Class FormImgCategory
             New DialogImgSmallGrpAddEdit(dt_small_grp, cate_name, large_name, large_code).ShowDialog(Me)
 
         If ret = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(BaseInfo.TEXT_D005, Me)
+            W.CommonModule.ShowNotice(BaseInfo.TEXT_D005, Me)
             Bind_SmallGrp(large_code)
             ' The last row by display ID is taken as the new small group. It immediately gets one
             ' other-level row beneath it.
@@ -588,7 +588,7 @@ Partial Public Class FormImgCategory
 
     Private Sub btn_small_grp_edit_Click(sender As Object, e As EventArgs) Handles btn_small_grp_edit.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim cate_name As String = CStr(c1fg_category.Item(c1fg_category.Row, COL_GrpName))
         Dim large_name As String = CStr(c1fg_large_grp.Item(c1fg_large_grp.Row, SCol_LgName))
@@ -601,7 +601,7 @@ Partial Public Class FormImgCategory
             New DialogImgSmallGrpAddEdit(dt_small_grp, cate_name, large_name, dr).ShowDialog(Me)
 
         If ret = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(BaseInfo.TEXT_D006, Me)
+            W.CommonModule.ShowNotice(BaseInfo.TEXT_D006, Me)
 
             Dim old_row As Integer = c1fg_small_grp.Row
 

@@ -14,7 +14,7 @@ Partial Public Class FormImgCategory
     ''' <param name="sender">イベント送信オブジェクト</param>
     ''' <param name="e">イベントデータ</param>
     Private Sub btn_small_grp_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_small_grp_delete.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
 
         With c1fg_small_grp
             ' Row is below Rows.Fixed when no data row is selected, for example -1 or a header
@@ -66,10 +66,10 @@ Partial Public Class FormImgCategory
                 Call afm(_grp_large_id)
 
                 '削除した後、カーソルを次の行に移動させる
-                Call Global.W.W.SelectNearRow(_row, c1fg_small_grp)
+                Call Global.W.CommonModule.SelectNearRow(_row, c1fg_small_grp)
 
                 '通知メッセージ表示
-                Call Global.W.W.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm2 & CStr(Global.W.ap.bew()), Me)
+                Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm2 & CStr(Global.W.ap.bew()), Me)
 
                 '点数変更フラグを立てる
                 afi = True
@@ -148,7 +148,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッド　追加ボタン押下時
     Private Sub btn_other_grp_add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_other_grp_add.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
 
         '現在選択行の大分類名、中分類名を取得
         Dim gb_nm1 As String = CStr(c1fg_category.Item(c1fg_category.Row, CStr(Global.W.ap.hhy())))
@@ -159,7 +159,7 @@ Partial Public Class FormImgCategory
 
         If New DialogImgOtherGrpAddEdit(afh, gb_nm1, gb_nm2, gb_nm3, grp_small_id).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '通知メッセージ表示
-            Call Global.W.W.ShowNotice(CStr(Global.W.ap.hib()), Me)
+            Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.hib()), Me)
             Call set_other_grp(grp_small_id)
             ' The last row of the reloaded grid is selected after adding.
             c1fg_other_grp.Row = c1fg_other_grp.Rows.Count - 1
@@ -170,7 +170,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッド 編集ボタン押下時
     Private Sub btn_other_grp_edit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_other_grp_edit.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
         '現在選択行の大分類名、中分類名を取得
         Dim gb_nm1 As String = CStr(c1fg_category.Item(c1fg_category.Row, CStr(Global.W.ap.hhy())))
         Dim gb_nm2 As String = CStr(c1fg_large_grp.Item(c1fg_large_grp.Row, CStr(Global.W.ap.cal())))
@@ -182,7 +182,7 @@ Partial Public Class FormImgCategory
 
         If New DialogImgOtherGrpAddEdit(afh, gb_nm1, gb_nm2, gb_nm3, _dr).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '通知メッセージ表示
-            Call Global.W.W.ShowNotice(CStr(Global.W.ap.hia()), Me)
+            Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.hia()), Me)
             ' The row index is kept across the reload so the same position stays selected after
             ' editing.
             Dim _row As Integer = c1fg_other_grp.Row
@@ -195,7 +195,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッド 行削除ボタン押下時
     Private Sub btn_other_grp_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_other_grp_delete.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
         With c1fg_other_grp
 
             If .Row < .Rows.Fixed Then
@@ -237,9 +237,9 @@ Partial Public Class FormImgCategory
                 Dim _row As Integer = .Row
                 'その他情報を再描画
                 Call set_other_grp(_grp_small_id)
-                Call Global.W.W.SelectNearRow(_row, c1fg_other_grp)
+                Call Global.W.CommonModule.SelectNearRow(_row, c1fg_other_grp)
                 '通知メッセージ表示
-                Call Global.W.W.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm & CStr(Global.W.ap.bew()), Me)
+                Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm & CStr(Global.W.ap.bew()), Me)
                 '点数変更フラグを立てる
                 afi = True
             End If

@@ -285,7 +285,7 @@ Partial Class FormImgCategory
     ''' 全件取得SQL (スキーマ・テーブル・並び順)
     ''' </summary>
     Private Shared Function Sql_select_all(ByVal schema As String, ByVal table As String, ByVal order_by As String) As String
-        Return Global.W.W.SQL_SELECT_ALL & schema & table & order_by
+        Return Global.W.CommonModule.SQL_SELECT_ALL & schema & table & order_by
     End Function
 
     Private Function update_data() As Boolean

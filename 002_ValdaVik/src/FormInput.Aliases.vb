@@ -1,4 +1,4 @@
-' FormInput: the messages, SQL and column names its pieces use, W.W's helpers, the connection
+' FormInput: the messages, SQL and column names its pieces use, W.CommonModule's helpers, the connection
 ' W.ad.W and the table W.ad.MST_INPUT.
 Partial Class FormInput
 
@@ -183,7 +183,7 @@ Partial Class FormInput
     End Property
 
     Private NotInheritable Class ClsGrid
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     Private NotInheritable Class def

@@ -22,7 +22,7 @@ Public Class FormIns
     Private Sub Form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         'パラメータ取得
-        Dim VersionMode = W.W.GetVersionMode()
+        Dim VersionMode = W.CommonModule.GetVersionMode()
 
         ' A non-numeric setting leaves all three buttons enabled in their designer order.
         If Not IsNumeric(VersionMode) Then
@@ -82,7 +82,7 @@ Public Class FormIns
     '/************************************************************************************************/
     Private Sub btn_anicom_Click(sender As System.Object, e As System.EventArgs) Handles btn_anicom.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' The master data refresh and the completion notice run only on OK. Cancelling leaves the
         ' masters as they were.
@@ -90,10 +90,10 @@ Public Class FormIns
 
             ' Both MST_INS and MST_INS_PLAN are refreshed for every insurer, not only for the one
             ' just registered.
-            W.W.OverWriteMst(W.AnicomDbStruc.MST_INS)
-            W.W.OverWriteMst(W.AnicomDbStruc.MST_INS_PLAN)
+            W.CommonModule.OverWriteMst(W.AnicomDbStruc.MST_INS)
+            W.CommonModule.OverWriteMst(W.AnicomDbStruc.MST_INS_PLAN)
 
-            W.W.ShowNotice(W.AnicomMsg.REGIST_COMPLETE_FOR_DOG_AND_CAT, Me)
+            W.CommonModule.ShowNotice(W.AnicomMsg.REGIST_COMPLETE_FOR_DOG_AND_CAT, Me)
 
         End If
 
@@ -107,14 +107,14 @@ Public Class FormIns
     '/************************************************************************************************/
     Private Sub btn_ipet_Click(sender As System.Object, e As System.EventArgs) Handles btn_ipet.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If New DialogIns(InsType.IPet).ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
 
-            W.W.OverWriteMst(W.AnicomDbStruc.MST_INS)
-            W.W.OverWriteMst(W.AnicomDbStruc.MST_INS_PLAN)
+            W.CommonModule.OverWriteMst(W.AnicomDbStruc.MST_INS)
+            W.CommonModule.OverWriteMst(W.AnicomDbStruc.MST_INS_PLAN)
 
-            W.W.ShowNotice(W.AnicomMsg.REGIST_COMPLETE_FOR_IPET, Me)
+            W.CommonModule.ShowNotice(W.AnicomMsg.REGIST_COMPLETE_FOR_IPET, Me)
 
         End If
 
@@ -128,14 +128,14 @@ Public Class FormIns
     '/************************************************************************************************/
     Private Sub btn_pf_Click(sender As System.Object, e As System.EventArgs) Handles btn_pf.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If New DialogIns(InsType.PetAndFamily).ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
 
-            W.W.OverWriteMst(W.AnicomDbStruc.MST_INS)
-            W.W.OverWriteMst(W.AnicomDbStruc.MST_INS_PLAN)
+            W.CommonModule.OverWriteMst(W.AnicomDbStruc.MST_INS)
+            W.CommonModule.OverWriteMst(W.AnicomDbStruc.MST_INS_PLAN)
 
-            W.W.ShowNotice(W.AnicomMsg.REGIST_COMPLETE_FOR_PET_AND_FAMILY, Me)
+            W.CommonModule.ShowNotice(W.AnicomMsg.REGIST_COMPLETE_FOR_PET_AND_FAMILY, Me)
 
         End If
 

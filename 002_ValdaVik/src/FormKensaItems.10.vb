@@ -72,11 +72,11 @@ Partial Public Class FormKensaItems
                 comm.Transaction.Commit()
             Catch ex As Exception
                 comm.Transaction.Rollback()
-                Global.W.W.EventChangedData(ex.Message)
+                Global.W.CommonModule.EventChangedData(ex.Message)
                 Return
             End Try
         End Using
-        Global.W.W.SetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, Now.ToString())
+        Global.W.CommonModule.SetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, Now.ToString())
         Me.form_result = Result.Suspend
         ' Suspend の値 (1) で閉じる: ShowDialog がそれを Result として返す
         Me.DialogResult = CType(Result.Suspend, System.Windows.Forms.DialogResult)

@@ -51,7 +51,7 @@ Partial Public Class FormKensaItems
 
             DrawGridRowSelectBackColorChange(select_row)
 
-            W.W.ShowNotice(String.Format(W.ap.bes, leci_kensa_name, W.ap.bew), Me)
+            W.CommonModule.ShowNotice(String.Format(W.ap.bes, leci_kensa_name, W.ap.bew), Me)
         End If
     End Sub
 
@@ -238,12 +238,12 @@ Partial Public Class FormKensaItems
                 comm.CommandText = String.Format(W.ap.cti, W.ad.TMP_BLOOD_EXAM_ITEM)
                 comm.ExecuteNonQuery()
             Catch ex As Exception
-                W.W.EventChangedData(ex.Message)
+                W.CommonModule.EventChangedData(ex.Message)
             Finally
                 conn.Close()
             End Try
         End Using
-        W.W.SetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, "")
+        W.CommonModule.SetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, "")
     End Sub
 #End Region
 #End Region

@@ -53,10 +53,10 @@ Partial Public Class FormKensaItems
                 Me.is_updated = True
             Catch ex As Exception
                 comm.Transaction.Rollback()
-                Global.W.W.EventChangedData(ex.Message)
+                Global.W.CommonModule.EventChangedData(ex.Message)
             End Try
         End Using
-        Global.W.W.ati(table)
+        Global.W.CommonModule.ati(table)
     End Sub
 
     ''' <summary>
@@ -134,9 +134,9 @@ Partial Public Class FormKensaItems
                " WHERE " & ColumnName.CODE & " IN (" & String.Join(",", names) & ")"
     End Function
 
-    ' 共通処理 (W.W)
+    ' 共通処理 (W.CommonModule)
     Private NotInheritable Class c
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     ' SQL の組み立て

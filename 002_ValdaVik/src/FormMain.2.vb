@@ -208,7 +208,7 @@ Partial Public Class FormMain
                 _cmd.CommandText = W.ap.dly() & W.ad.MST_ND & W.ap.dlz() & ndId & W.ap.ecb()
                 _cmd.ExecuteNonQuery()
 
-                Dim server As String = W.W.GetRegValue(W.ap.ecc(), W.ap.ecd(), W.ap.ece())
+                Dim server As String = W.CommonModule.GetRegValue(W.ap.ecc(), W.ap.ecd(), W.ap.ece())
 
                 Select Case server
                     ' Only the listed values reach the update below. Any other registry value is

@@ -18,13 +18,13 @@ Partial Public Class FormMain
 
         ' テーブルメンテナンス
         TableMaintenance()
-        Global.W.W.UpdateDatabaseSchema()
+        Global.W.CommonModule.UpdateDatabaseSchema()
 
         ' バージョン
         lbl_ver.Text = lbl_ver.Text & My.Application.Info.Version.ToString
 
         ' 検査項目テンポラリデータが残っている場合はメッセージを表示する.
-        If (Global.W.W.IsExistTmpData(Global.W.ad.TMP_BLOOD_EXAM_ITEM)) Then
+        If (Global.W.CommonModule.IsExistTmpData(Global.W.ad.TMP_BLOOD_EXAM_ITEM)) Then
             lbl_is_exist_kensa.Text = Global.W.ap.fyj()
         Else
             lbl_is_exist_kensa.Text = ""

@@ -27,12 +27,12 @@ Partial Public Class FormMain
     Private Sub OnActivated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         ' 料金テンポラリデータが残っている場合はメッセージを表示する.
-        If (Global.W.W.IsExistTmpData(ad.TMP_RYOKIN)) Then
+        If (Global.W.CommonModule.IsExistTmpData(ad.TMP_RYOKIN)) Then
             lbl_is_exist_ryokin.Text = ap.ejg
         Else
             lbl_is_exist_ryokin.Text = ""
         End If
-        lbl_security_pw_state.Text = Global.W.W.f()
+        lbl_security_pw_state.Text = Global.W.CommonModule.f()
     End Sub
 
     ''' <summary>
@@ -47,7 +47,7 @@ Partial Public Class FormMain
         ' and MouseMove build the same rectangle, so keep all three in step if the image or the
         ' offset changes.
         Dim rectf As RectangleF = New RectangleF(New PointF(7, 8), New SizeF(img.Width * APPSIZE, img.Height * APPSIZE))
-        Global.W.W.drawimggradbtn(btn_home, img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
+        Global.W.CommonModule.drawimggradbtn(btn_home, img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
         Me.gbx_Ekarte.Enabled = True
         ' Initial focus goes to btn_dummy rather than to one of the menu buttons.
         btn_dummy.Focus()
@@ -68,7 +68,7 @@ Partial Public Class FormMain
 
         Dim img As Bitmap = My.Resources.Resources.img_home
         Dim rectf As RectangleF = New RectangleF(New PointF(7, 8), New SizeF(img.Width * APPSIZE, img.Height * APPSIZE))
-        Global.W.W.drawimggradbtn(CType(sender, Button), img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
+        Global.W.CommonModule.drawimggradbtn(CType(sender, Button), img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
 
     End Sub
     Private Sub btn_home_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btn_home.MouseMove
@@ -76,7 +76,7 @@ Partial Public Class FormMain
         Dim img As Bitmap = My.Resources.Resources.img_home
         ' Point converts implicitly to PointF, so this rectangle matches the one in OnShown.
         Dim rectf As RectangleF = New RectangleF(New Point(7, 8), New SizeF(img.Width * APPSIZE, img.Height * APPSIZE))
-        Global.W.W.drawimggradbtn(CType(sender, Button), img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
+        Global.W.CommonModule.drawimggradbtn(CType(sender, Button), img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
 
     End Sub
 
@@ -91,10 +91,10 @@ Partial Public Class FormMain
         ' everything as it was.
         If (New FormClinicData).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' 医療機関マスタの更新に伴う更新処理
-            Global.W.W.ati(ad.MST_CLINIC)
+            Global.W.CommonModule.ati(ad.MST_CLINIC)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eiy, Me)
+            Global.W.CommonModule.ShowNotice(ap.eiy, Me)
         End If
     End Sub
 
@@ -104,10 +104,10 @@ Partial Public Class FormMain
     Private Sub btn_Master2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clinic_vet_staff.Click
         If (New FormVetStaff).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' 獣医師マスタの更新に伴う更新処理
-            Global.W.W.ati(ad.MST_STAFF)
+            Global.W.CommonModule.ati(ad.MST_STAFF)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eix, Me)
+            Global.W.CommonModule.ShowNotice(ap.eix, Me)
         End If
     End Sub
 
@@ -117,7 +117,7 @@ Partial Public Class FormMain
     Private Sub btn_Master3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cust_auto_no.Click
         If (New FormCustNumbering).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eiw, Me)
+            Global.W.CommonModule.ShowNotice(ap.eiw, Me)
         End If
     End Sub
 
@@ -135,14 +135,14 @@ Partial Public Class FormMain
     Private Sub btn_Pet1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pet_kind.Click
         If (New FormPetKind).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '動物マスタ更新による更新削除
-            Global.W.W.ati(ad.MST_PET_KIND)
-            Global.W.W.ati(ad.MST_PET_BREED)
-            Global.W.W.ati(ad.MST_PET_HAIR_COLOR)
-            Global.W.W.ati(ad.MST_PET_CHARACTER)
-            Global.W.W.ati(ad.MST_PET_BUILD)
+            Global.W.CommonModule.ati(ad.MST_PET_KIND)
+            Global.W.CommonModule.ati(ad.MST_PET_BREED)
+            Global.W.CommonModule.ati(ad.MST_PET_HAIR_COLOR)
+            Global.W.CommonModule.ati(ad.MST_PET_CHARACTER)
+            Global.W.CommonModule.ati(ad.MST_PET_BUILD)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eiv, Me)
+            Global.W.CommonModule.ShowNotice(ap.eiv, Me)
         End If
     End Sub
 
@@ -152,12 +152,12 @@ Partial Public Class FormMain
     Private Sub btn_Pet2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pet_etc.Click
         If (New FormPetCommon).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '食種、飼料、好物
-            Global.W.W.ati(ad.MST_PET_DIETARY)
-            Global.W.W.ati(ad.MST_PET_FEEDLOT)
-            Global.W.W.ati(ad.MST_PET_LIKEFOOD)
+            Global.W.CommonModule.ati(ad.MST_PET_DIETARY)
+            Global.W.CommonModule.ati(ad.MST_PET_FEEDLOT)
+            Global.W.CommonModule.ati(ad.MST_PET_LIKEFOOD)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eiu, Me)
+            Global.W.CommonModule.ShowNotice(ap.eiu, Me)
         End If
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class FormMain
 
         If (New FormInput).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eit, Me)
+            Global.W.CommonModule.ShowNotice(ap.eit, Me)
         End If
     End Sub
 
@@ -207,7 +207,7 @@ Partial Public Class FormMain
     Private Sub btn_YoyakuShochi4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_pvnt_nomi.Click
         ' ノミダニ台帳を開く
         If (New FormPvntNomi).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Global.W.W.ShowNotice(ap.eis, Me)
+            Global.W.CommonModule.ShowNotice(ap.eis, Me)
         End If
     End Sub
 
@@ -236,14 +236,14 @@ Partial Public Class FormMain
     Private Sub btn_RyokinUriage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_spec_ryokin.Click
         ' The previous notice is cleared before the fee flow starts. This way a cancel at the
         ' temp-data dialog leaves no stale notice.
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
 
         ' 料金テンポラリデータの存在を確認する
         Dim IsUpdateStart As Boolean = False
         ' This value is read even when no temp data exists, but it is passed on only when the fee
         ' screen resumes from temp data.
-        Dim b_pas As String = Global.W.W.GetRegValue_System(ad.REG_NAME_RYOKIN_TEMP_UPDATE, "")
-        If (Global.W.W.IsExistTmpData(ad.TMP_RYOKIN)) Then
+        Dim b_pas As String = Global.W.CommonModule.GetRegValue_System(ad.REG_NAME_RYOKIN_TEMP_UPDATE, "")
+        If (Global.W.CommonModule.IsExistTmpData(ad.TMP_RYOKIN)) Then
             ' Yes resumes from the temp data and No opens a fresh fee screen. Any other result,
             ' such as closing the dialog, cancels without opening the fee screen.
             Select Case New DialogRyokinTemp(b_pas).ShowDialog
@@ -270,10 +270,10 @@ Partial Public Class FormMain
         ' is.
         Select Case form_new.ShowDialog(Me)
             Case Result.OK
-                Global.W.W.ShowNotice(ap.eiq, Me)
+                Global.W.CommonModule.ShowNotice(ap.eiq, Me)
                 lbl_is_exist_ryokin.Text = ""
             Case Result.Suspend
-                Global.W.W.ShowNotice(ap.eir, Me)
+                Global.W.CommonModule.ShowNotice(ap.eir, Me)
         End Select
     End Sub
 
@@ -283,7 +283,7 @@ Partial Public Class FormMain
     Private Sub btn_RyokinUriage2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_spec_ryokin_set.Click
         If (New FormSetRyokin).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eip, Me)
+            Global.W.CommonModule.ShowNotice(ap.eip, Me)
         End If
     End Sub
 
@@ -337,12 +337,12 @@ Partial Public Class FormMain
     Private Sub btn_KenshaKekka2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_blood_eval.Click
         If (New FormBloodEval).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '血液検査評価マスタの更新に伴う削除処理
-            Global.W.W.ati(ad.MST_BLOOD_EXAM_EVAL)
+            Global.W.CommonModule.ati(ad.MST_BLOOD_EXAM_EVAL)
             '血液検査所見マスタの更新に伴う削除処理
-            Global.W.W.ati(ad.MST_BLOOD_EXAM_FINDING)
+            Global.W.CommonModule.ati(ad.MST_BLOOD_EXAM_FINDING)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eio, Me)
+            Global.W.CommonModule.ShowNotice(ap.eio, Me)
         End If
     End Sub
 
@@ -354,10 +354,10 @@ Partial Public Class FormMain
     Private Sub btn_KenshaKekka3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_blood_prtsetting.Click
         If (New FormBloodPrtSetting).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '印刷位置設定マスタの更新に伴う更新処理
-            Global.W.W.ati(ad.MST_PRT_SETTING)
+            Global.W.CommonModule.ati(ad.MST_PRT_SETTING)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.ein, Me)
+            Global.W.CommonModule.ShowNotice(ap.ein, Me)
         End If
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_co.Click
         If (New FormDmComment).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eim, Me)
+            Global.W.CommonModule.ShowNotice(ap.eim, Me)
         End If
     End Sub
 
@@ -379,10 +379,10 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_label.Click
         If (New FormDmLabel).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '機能別の印刷位置設定マスタの更新に伴う更新処理
-            Global.W.W.ati(ad.MST_PRT_POS)
+            Global.W.CommonModule.ati(ad.MST_PRT_POS)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eil, Me)
+            Global.W.CommonModule.ShowNotice(ap.eil, Me)
         End If
     End Sub
 
@@ -392,12 +392,12 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_postcard.Click
         If (New FormDmPostCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '印刷位置設定マスタの更新に伴う更新処理
-            Global.W.W.ati(ad.MST_PRT_SETTING)
+            Global.W.CommonModule.ati(ad.MST_PRT_SETTING)
             '機能別の印刷位置設定マスタの更新に伴う更新処理
-            Global.W.W.ati(ad.MST_PRT_POS)
+            Global.W.CommonModule.ati(ad.MST_PRT_POS)
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eik, Me)
+            Global.W.CommonModule.ShowNotice(ap.eik, Me)
         End If
     End Sub
 
@@ -417,7 +417,7 @@ Partial Public Class FormMain
     Private Sub btn_Etc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_img_category.Click
         If (New FormImgCategory).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eij, Me)
+            Global.W.CommonModule.ShowNotice(ap.eij, Me)
         End If
     End Sub
 
@@ -427,7 +427,7 @@ Partial Public Class FormMain
     Private Sub btn_Etc3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_move_path.Click
         If (New FormMoviePath).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eii, Me)
+            Global.W.CommonModule.ShowNotice(ap.eii, Me)
         End If
     End Sub
 
@@ -437,7 +437,7 @@ Partial Public Class FormMain
     Private Sub btn_Etc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_taboo.Click
         If (New FormTaboo).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eih, Me)
+            Global.W.CommonModule.ShowNotice(ap.eih, Me)
         End If
     End Sub
 
@@ -447,7 +447,7 @@ Partial Public Class FormMain
     Private Sub btn_Etc5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_userflag.Click
         If (New FormUserFlag).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eig, Me)
+            Global.W.CommonModule.ShowNotice(ap.eig, Me)
         End If
     End Sub
 
@@ -464,11 +464,11 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub btn_Etc7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_number_display.Click
         ' The old notice is cleared first, so a cancelled dialog leaves none showing.
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
 
         If (New FormNumberDisplay).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.eif, Me)
+            Global.W.CommonModule.ShowNotice(ap.eif, Me)
         End If
     End Sub
 
@@ -478,7 +478,7 @@ Partial Public Class FormMain
     Private Sub btn_rewrite_card_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rewrite.Click
 
         '「プリンタ」の登録情報 チェック
-        Dim prt_name As String = Global.W.W.GetRegValue(ap.ehy, ap.ehz, "")
+        Dim prt_name As String = Global.W.CommonModule.GetRegValue(ap.ehy, ap.ehz, "")
         ' The printer check comes first. With no printer registered, the card printer is never
         ' read.
         If (prt_name = "") Then
@@ -487,7 +487,7 @@ Partial Public Class FormMain
         End If
 
         '「カードプリンタの選択」の登録情報 チェック
-        Dim card_prt_name As String = Global.W.W.r
+        Dim card_prt_name As String = Global.W.CommonModule.r
         If (card_prt_name = "") Then
 
             MessageBox.Show(ap.eic, ap.eid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -505,10 +505,10 @@ Partial Public Class FormMain
 
         ' The two ati calls run only on OK, and ad.f is handled before ad.r.
         If (New FormRewriteCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Global.W.W.ati(ad.f)
-            Global.W.W.ati(ad.r)
+            Global.W.CommonModule.ati(ad.f)
+            Global.W.CommonModule.ati(ad.r)
 
-            Global.W.W.ShowNotice(ap.eie, Me)
+            Global.W.CommonModule.ShowNotice(ap.eie, Me)
         End If
     End Sub
 
@@ -516,7 +516,7 @@ Partial Public Class FormMain
 
         If (New FormHospCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.ehx, Me)
+            Global.W.CommonModule.ShowNotice(ap.ehx, Me)
         End If
 
     End Sub
@@ -529,7 +529,7 @@ Partial Public Class FormMain
         If (New FormGeneralPw).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
             ' メッセージ
-            Global.W.W.ShowNotice(ap.ehw, Me)
+            Global.W.CommonModule.ShowNotice(ap.ehw, Me)
         End If
     End Sub
 
@@ -538,11 +538,11 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub btn_etc8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cash_drawer.Click
         ' The old notice is cleared first, so a cancelled dialog leaves none showing.
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
 
         If (New FormCashDrawer).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' メッセージ
-            Global.W.W.ShowNotice(ap.ehv, Me)
+            Global.W.CommonModule.ShowNotice(ap.ehv, Me)
         End If
 
     End Sub
@@ -555,9 +555,9 @@ Partial Public Class FormMain
         If (form_new.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
             ' After OK, the notice text depends on the form's aeb flag.
             If (form_new.aeb) Then
-                Global.W.W.ShowNotice(ap.eht, Me)
+                Global.W.CommonModule.ShowNotice(ap.eht, Me)
             Else
-                Global.W.W.ShowNotice(ap.ehu, Me)
+                Global.W.CommonModule.ShowNotice(ap.ehu, Me)
             End If
         End If
     End Sub
@@ -570,9 +570,9 @@ Partial Public Class FormMain
         If (form_new.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
             ' After OK, the notice text depends on the form's ahp flag.
             If (form_new.ahp) Then
-                Global.W.W.ShowNotice(ap.ehr, Me)
+                Global.W.CommonModule.ShowNotice(ap.ehr, Me)
             Else
-                Global.W.W.ShowNotice(ap.ehs, Me)
+                Global.W.CommonModule.ShowNotice(ap.ehs, Me)
             End If
         End If
     End Sub

@@ -294,8 +294,4 @@ Partial Class FormPetCommon
         End Property
     End Class
 
-    Private NotInheritable Class Utility
-        Inherits Global.W.W
-    End Class
-
 End Class

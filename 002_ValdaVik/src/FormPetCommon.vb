@@ -71,9 +71,9 @@ Public Class FormPetCommon
         End Using
 
         ' 以下の設定がないとサイズ変更で暴れる。
-        Utility.SetC1FlexGridBase(c1fg_dietary)
-        Utility.SetC1FlexGridBase(c1fg_feedlot)
-        Utility.SetC1FlexGridBase(c1fg_likefood)
+        CommonModule.SetC1FlexGridBase(c1fg_dietary)
+        CommonModule.SetC1FlexGridBase(c1fg_feedlot)
+        CommonModule.SetC1FlexGridBase(c1fg_likefood)
 
         ' テーブルデータを一覧に反映
         Call listdietary()  ' 種類(食餌)
@@ -100,7 +100,7 @@ Public Class FormPetCommon
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         ' The confirmation defaults to No. DialogResult is set only when the save returns True, so
         ' after a failed save the form stays open with the in-memory edits kept for another try.
@@ -127,7 +127,7 @@ Public Class FormPetCommon
     Private Sub Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         ' データ変化がある場合は確認する
         If isDataChanged Then
@@ -376,14 +376,14 @@ Public Class FormPetCommon
     Private Sub Dietary_add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_dietary_add.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         ' The dialog gets the table itself and Nothing as the row. After OK, the newest row under
         ' SORT_NEWEST is taken as the one just added, so the new row must be in daDietary by then.
         Dim dlg As New DialogPetCommonAddEdit(daDietary, DialogPetCommonAddEdit.PetCommonType.Dietary, Nothing)
         If dlg.ShowDialog(Me) = DialogResult.OK Then
             ' 追加完了メッセージ
-            Utility.ShowNotice(Common.ADD_DATA_MESSAGE, Me)
+            CommonModule.ShowNotice(Common.ADD_DATA_MESSAGE, Me)
             With c1fg_dietary
                 ' The id is read before relisting, because listdietary clears and rebuilds the
                 ' grid. FindRow then reselects the row by an exact match in the data-id column.
@@ -404,7 +404,7 @@ Public Class FormPetCommon
     Private Sub Dietary_edit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_dietary_edit.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         With c1fg_dietary
             Dim DataId As Integer = CInt(.Item(.Row, Common.CMN_DATAID))
@@ -415,7 +415,7 @@ Public Class FormPetCommon
             Dim dlg As New DialogPetCommonAddEdit(daDietary, DialogPetCommonAddEdit.PetCommonType.Dietary, dr)
             If dlg.ShowDialog(Me) = DialogResult.OK Then
                 ' 更新完了メッセージ
-                Utility.ShowNotice(Common.UPDATE_DATA_MESSAGE, Me)
+                CommonModule.ShowNotice(Common.UPDATE_DATA_MESSAGE, Me)
                 Call listdietary()
                 .Row = .FindRow(DataId, .Rows.Fixed, .Cols(Common.CMN_DATAID).Index, True)
                 Call .Focus()
@@ -432,7 +432,7 @@ Public Class FormPetCommon
     Private Sub Dietary_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_dietary_delete.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         With c1fg_dietary
             If .Row < .Rows.Fixed Then
@@ -472,10 +472,10 @@ Public Class FormPetCommon
                 Call listdietary()
 
                 ' 状態を元に戻す。
-                Utility.SelectNearRow(idx, c1fg_dietary)
+                CommonModule.SelectNearRow(idx, c1fg_dietary)
 
                 ' 完了メッセージ
-                Utility.ShowNotice(Common.DELETE_DATA_MESSAGE, Me)
+                CommonModule.ShowNotice(Common.DELETE_DATA_MESSAGE, Me)
 
                 ' データ変化
                 isDataChanged = True
@@ -545,14 +545,14 @@ Public Class FormPetCommon
     Private Sub Feedlot_add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_feedlot_add.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         ' Same flow as the dietary add, against daFeedlot with SORT_NEWEST_FEEDLOT and its own id
         ' column.
         Dim dlg As New DialogPetCommonAddEdit(daFeedlot, DialogPetCommonAddEdit.PetCommonType.Feedlot, Nothing)
         If dlg.ShowDialog(Me) = DialogResult.OK Then
             ' 追加完了メッセージ
-            Utility.ShowNotice(Common.ADD_DATA_MESSAGE_FEEDLOT, Me)
+            CommonModule.ShowNotice(Common.ADD_DATA_MESSAGE_FEEDLOT, Me)
             With c1fg_feedlot
                 ' Read before listfeedlot rebuilds the grid, so the added row can be reselected by
                 ' id afterwards.
@@ -573,7 +573,7 @@ Public Class FormPetCommon
     Private Sub Feedlot_edit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_feedlot_edit.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         With c1fg_feedlot
             Dim DataId As Integer = CInt(.Item(.Row, Common.CMN_DATAID_FEEDLOT))
@@ -583,7 +583,7 @@ Public Class FormPetCommon
             Dim dlg As New DialogPetCommonAddEdit(daFeedlot, DialogPetCommonAddEdit.PetCommonType.Feedlot, dr)
             If dlg.ShowDialog(Me) = DialogResult.OK Then
                 ' 更新完了メッセージ
-                Utility.ShowNotice(Common.UPDATE_DATA_MESSAGE_FEEDLOT, Me)
+                CommonModule.ShowNotice(Common.UPDATE_DATA_MESSAGE_FEEDLOT, Me)
                 Call listfeedlot()
                 .Row = .FindRow(DataId, .Rows.Fixed, .Cols(Common.CMN_DATAID_FEEDLOT).Index, True)
                 Call .Focus()
@@ -600,7 +600,7 @@ Public Class FormPetCommon
     Private Sub Feedlot_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_feedlot_delete.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         With c1fg_feedlot
             If .Row < .Rows.Fixed Then
@@ -638,10 +638,10 @@ Public Class FormPetCommon
                 Call listfeedlot()
 
                 ' 状態を元に戻す。
-                Utility.SelectNearRow(idx, c1fg_feedlot)
+                CommonModule.SelectNearRow(idx, c1fg_feedlot)
 
                 ' 完了メッセージ
-                Utility.ShowNotice(Common.DELETE_DATA_MESSAGE_FEEDLOT, Me)
+                CommonModule.ShowNotice(Common.DELETE_DATA_MESSAGE_FEEDLOT, Me)
 
                 ' データ変化
                 isDataChanged = True
@@ -708,14 +708,14 @@ Public Class FormPetCommon
     Private Sub Likefood_add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_likefood_add.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         ' Same flow as the dietary add, against daLikeFood with SORT_NEWEST_LIKEFOOD and its own
         ' id column.
         Dim dlg As New DialogPetCommonAddEdit(daLikeFood, DialogPetCommonAddEdit.PetCommonType.Likefood, Nothing)
         If dlg.ShowDialog(Me) = DialogResult.OK Then
             ' 追加完了メッセージ
-            Utility.ShowNotice(Common.ADD_DATA_MESSAGE_LIKEFOOD, Me)
+            CommonModule.ShowNotice(Common.ADD_DATA_MESSAGE_LIKEFOOD, Me)
             With c1fg_likefood
                 ' Read before listlikefood rebuilds the grid, so the added row can be reselected
                 ' by id afterwards.
@@ -736,7 +736,7 @@ Public Class FormPetCommon
     Private Sub Likefood_edit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_likefood_edit.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         With c1fg_likefood
             Dim DataId As Integer = CInt(.Item(.Row, Common.CMN_DATAID_LIKEFOOD))
@@ -746,7 +746,7 @@ Public Class FormPetCommon
             Dim dlg As New DialogPetCommonAddEdit(daLikeFood, DialogPetCommonAddEdit.PetCommonType.Likefood, cmn_data_id)
             If dlg.ShowDialog(Me) = DialogResult.OK Then
                 ' 更新完了メッセージ
-                Utility.ShowNotice(Common.UPDATE_DATA_MESSAGE_LIKEFOOD, Me)
+                CommonModule.ShowNotice(Common.UPDATE_DATA_MESSAGE_LIKEFOOD, Me)
                 Call listlikefood()
                 .Row = .FindRow(DataId, .Rows.Fixed, .Cols(Common.CMN_DATAID_LIKEFOOD).Index, True)
                 Call .Focus()
@@ -763,7 +763,7 @@ Public Class FormPetCommon
     Private Sub Likefood_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_likefood_delete.Click
 
         ' 全体共通押されたらメッセージ消す処理
-        Utility.EraseNotice()
+        CommonModule.EraseNotice()
 
         With c1fg_likefood
             If .Row < .Rows.Fixed Then
@@ -800,10 +800,10 @@ Public Class FormPetCommon
                 Call listlikefood()
 
                 ' 状態を元に戻す。
-                Utility.SelectNearRow(idx, c1fg_likefood)
+                CommonModule.SelectNearRow(idx, c1fg_likefood)
 
                 ' 完了メッセージ
-                Utility.ShowNotice(Common.DELETE_DATA_MESSAGE_LIKEFOOD, Me)
+                CommonModule.ShowNotice(Common.DELETE_DATA_MESSAGE_LIKEFOOD, Me)
 
                 ' データ変化
                 isDataChanged = True

@@ -21,7 +21,7 @@ Partial Public Class FormPetKind
     ''' <remarks></remarks>
     Private Sub btn_delete_build_Click(sender As Object, e As EventArgs) Handles btn_delete_build.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         With c1fg_build
             Dim intKindId = CInt(c1fg_kind.Item(c1fg_kind.Row, W.ap.fxo))
@@ -56,8 +56,8 @@ Partial Public Class FormPetKind
             ' neighbouring row.
             Dim intPos = .Row
             Call _showBuild(intKindId)
-            W.W.SelectNearRow(intPos, c1fg_build)
-            Call W.W.ShowNotice(W.ap.gtk, Me)
+            W.CommonModule.SelectNearRow(intPos, c1fg_build)
+            Call W.CommonModule.ShowNotice(W.ap.gtk, Me)
             m_blnDirty = True
         End With
     End Sub

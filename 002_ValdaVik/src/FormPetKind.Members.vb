@@ -419,7 +419,7 @@ Friend Module FormPetKindExtensions
 
     <System.Runtime.CompilerServices.Extension()>
     Friend Sub SetC1FlexGridBase(ByVal c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
-        Global.W.W.SetC1FlexGridBase(c1fg)
+        Global.W.CommonModule.SetC1FlexGridBase(c1fg)
     End Sub
 
     <System.Runtime.CompilerServices.Extension()>

@@ -74,10 +74,10 @@ Partial Public Class FormPrint
             ' inch. CInt rounds each converted twip value to the nearest integer, with halves
             ' going to the even number. Every constructor builds the margins this same way.
             printdoc.PrinterSettings.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(
-             CInt(W.W.TwipsToIn(.MarginLeft)),
-             CInt(W.W.TwipsToIn(.MarginRight)),
-             CInt(W.W.TwipsToIn(.MarginTop)),
-             CInt(W.W.TwipsToIn(.MarginBottom)))
+             CInt(W.CommonModule.TwipsToIn(.MarginLeft)),
+             CInt(W.CommonModule.TwipsToIn(.MarginRight)),
+             CInt(W.CommonModule.TwipsToIn(.MarginTop)),
+             CInt(W.CommonModule.TwipsToIn(.MarginBottom)))
             ' This must stay after the margin assignment so the document's page settings are taken
             ' with the report margins already in place.
             printdoc.DefaultPageSettings = printdoc.PrinterSettings.DefaultPageSettings
@@ -107,10 +107,10 @@ Partial Public Class FormPrint
         With c1report.Layout
             ''帳票用紙の余白の設定
             printdoc.PrinterSettings.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(
-            CInt(W.W.TwipsToIn(.MarginLeft)),
-            CInt(W.W.TwipsToIn(.MarginRight)),
-            CInt(W.W.TwipsToIn(.MarginTop)),
-            CInt(W.W.TwipsToIn(.MarginBottom)))
+            CInt(W.CommonModule.TwipsToIn(.MarginLeft)),
+            CInt(W.CommonModule.TwipsToIn(.MarginRight)),
+            CInt(W.CommonModule.TwipsToIn(.MarginTop)),
+            CInt(W.CommonModule.TwipsToIn(.MarginBottom)))
             printdoc.DefaultPageSettings = printdoc.PrinterSettings.DefaultPageSettings
         End With
 
@@ -130,10 +130,10 @@ Partial Public Class FormPrint
         Dim printdoc As PrintDocument = c1report.Document
         With c1report.Layout
             printdoc.PrinterSettings.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(
-             CInt(W.W.TwipsToIn(.MarginLeft)),
-             CInt(W.W.TwipsToIn(.MarginRight)),
-             CInt(W.W.TwipsToIn(.MarginTop)),
-             CInt(W.W.TwipsToIn(.MarginBottom)))
+             CInt(W.CommonModule.TwipsToIn(.MarginLeft)),
+             CInt(W.CommonModule.TwipsToIn(.MarginRight)),
+             CInt(W.CommonModule.TwipsToIn(.MarginTop)),
+             CInt(W.CommonModule.TwipsToIn(.MarginBottom)))
             printdoc.DefaultPageSettings = printdoc.PrinterSettings.DefaultPageSettings
         End With
 
@@ -163,10 +163,10 @@ Partial Public Class FormPrint
         Dim printdoc As PrintDocument = c1report.Document
         With c1report.Layout
             printdoc.PrinterSettings.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(
-            CInt(W.W.TwipsToIn(.MarginLeft)),
-            CInt(W.W.TwipsToIn(.MarginRight)),
-            CInt(W.W.TwipsToIn(.MarginTop)),
-            CInt(W.W.TwipsToIn(.MarginBottom)))
+            CInt(W.CommonModule.TwipsToIn(.MarginLeft)),
+            CInt(W.CommonModule.TwipsToIn(.MarginRight)),
+            CInt(W.CommonModule.TwipsToIn(.MarginTop)),
+            CInt(W.CommonModule.TwipsToIn(.MarginBottom)))
             printdoc.DefaultPageSettings = printdoc.PrinterSettings.DefaultPageSettings
         End With
 
@@ -190,10 +190,10 @@ Partial Public Class FormPrint
         Dim printdoc As PrintDocument = c1report.Document
         With c1report.Layout
             printdoc.PrinterSettings.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(
-             CInt(W.W.TwipsToIn(.MarginLeft)),
-             CInt(W.W.TwipsToIn(.MarginRight)),
-             CInt(W.W.TwipsToIn(.MarginTop)),
-             CInt(W.W.TwipsToIn(.MarginBottom)))
+             CInt(W.CommonModule.TwipsToIn(.MarginLeft)),
+             CInt(W.CommonModule.TwipsToIn(.MarginRight)),
+             CInt(W.CommonModule.TwipsToIn(.MarginTop)),
+             CInt(W.CommonModule.TwipsToIn(.MarginBottom)))
             printdoc.DefaultPageSettings = printdoc.PrinterSettings.DefaultPageSettings
         End With
         ' The HospCard variant keeps no calling dialog and no tack parameters. Shown therefore

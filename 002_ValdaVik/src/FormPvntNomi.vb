@@ -29,8 +29,8 @@ Public Class FormPvntNomi
             End Try
         End Using
 
-        Call W.W.SetC1FlexGridBase(c1fg_nomi)
-        Call W.W.SetC1RowGlyph(c1fg_nomi)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_nomi)
+        Call W.CommonModule.SetC1RowGlyph(c1fg_nomi)
 
         c1fg_nomi.Styles.Add(STYLE_INVISIBLE_A).BackColor = W.ad.colorG1
         c1fg_nomi.Styles.Add(STYLE_VISIBLE).BackColor = Color.White
@@ -86,7 +86,7 @@ Public Class FormPvntNomi
     '確定
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
         ' The default button is No, so a stray Enter does not save.
         If MessageBox.Show(W.ap.glz(), W.ap.bck(), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             If UpdateDB() = True Then
@@ -99,7 +99,7 @@ Public Class FormPvntNomi
     '閉じる
     Private Sub btn_cancel_Click(sender As Object, e As EventArgs) Handles btn_cancel.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         ' The prompt is skipped when nothing was changed on this screen.
         If Not isEdited OrElse MessageBox.Show(W.ap.Ο(), W.ap.bci(), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
@@ -111,11 +111,11 @@ Public Class FormPvntNomi
     '新規追加
     Private Sub btn_add_item_Click(sender As Object, e As EventArgs) Handles btn_add_item.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
         If New DialogPvntNomiAddEdit(dtNomi, cbbx_kind.Text, Nothing).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Call FillNomiGrid()
             c1fg_nomi.Row = c1fg_nomi.Rows.Count - 1  '末尾（追加分）へ
-            Call W.W.ShowNotice(W.ap.gly(), Me)
+            Call W.CommonModule.ShowNotice(W.ap.gly(), Me)
             isEdited = True
         End If
 
@@ -124,7 +124,7 @@ Public Class FormPvntNomi
     '編集
     Private Sub btn_edit_item_Click(sender As Object, e As EventArgs) Handles btn_edit_item.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         '選択行がない場合、スルー
         If c1fg_nomi.Row < c1fg_nomi.Rows.Fixed Then
@@ -145,7 +145,7 @@ Public Class FormPvntNomi
             ' After refilling, row positions may change, so the edited row is found again by its
             ' sort index.
             c1fg_nomi.Row = c1fg_nomi.FindRow(nomiRow(W.ap.gkz()), c1fg_nomi.Rows.Fixed, c1fg_nomi.Cols(W.ap.gkz()).Index, True)
-            Call W.W.ShowNotice(W.ap.glx(), Me)
+            Call W.CommonModule.ShowNotice(W.ap.glx(), Me)
             isEdited = True
         End If
 
@@ -154,7 +154,7 @@ Public Class FormPvntNomi
     '削除
     Private Sub btn_delete_item_Click(sender As Object, e As EventArgs) Handles btn_delete_item.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         '選択行がない場合、スルー
         If c1fg_nomi.Row < c1fg_nomi.Rows.Fixed Then
@@ -194,8 +194,8 @@ Public Class FormPvntNomi
             '表示設定
             Dim selectedRow As Integer = c1fg_nomi.Row
             Call FillNomiGrid()
-            Call W.W.SelectNearRow(selectedRow, c1fg_nomi)
-            Call W.W.ShowNotice(W.ap.bes() & nomiName & W.ap.bew(), Me)
+            Call W.CommonModule.SelectNearRow(selectedRow, c1fg_nomi)
+            Call W.CommonModule.ShowNotice(W.ap.bes() & nomiName & W.ap.bew(), Me)
             isEdited = True
         End If
 

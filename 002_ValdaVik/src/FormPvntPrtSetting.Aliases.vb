@@ -1,22 +1,22 @@
-' FormPvntPrtSetting: W.W's notices and master reload and the print setting tables (W.ad) under the names its pieces
+' FormPvntPrtSetting: W.CommonModule's notices and master reload and the print setting tables (W.ad) under the names its pieces
 ' use.
 Partial Public Class FormPvntPrtSetting
 
     ''' <summary>
-    ''' 共通処理 (W.W) の別名
+    ''' 共通処理 (W.CommonModule) の別名
     ''' </summary>
     Private NotInheritable Class MainForm
         Friend Shared Sub EraseNotice()
-            W.W.EraseNotice()
+            W.CommonModule.EraseNotice()
         End Sub
         Friend Shared Sub ShowNotice(msg As String, parent As Form)
-            W.W.ShowNotice(msg, parent)
+            W.CommonModule.ShowNotice(msg, parent)
         End Sub
         ''' <summary>
         ''' 保存したマスタの読み込みし直し
         ''' </summary>
         Friend Shared Sub buildBunshoXmls(tblname As String)
-            W.W.ati(tblname)
+            W.CommonModule.ati(tblname)
         End Sub
     End Class
 

@@ -10,7 +10,7 @@ Public Class FormPvntVaccine
 
     Private Sub btn_vac_pvnt_Click(sender As Object, e As EventArgs) Handles btn_vac_pvnt.Click
         If (New DialogPvntVaccine).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            W.W.ShowNotice(W.ap.fwb(), Me)
+            W.CommonModule.ShowNotice(W.ap.fwb(), Me)
         End If
 
     End Sub
@@ -19,12 +19,12 @@ Public Class FormPvntVaccine
         If (New DialogPvntAntibodyExam).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' Runs only when the dialog returns OK; a cancelled entry refreshes nothing and shows
             ' no notice.
-            W.W.ati(W.ad.ce)
-            W.W.ati(W.ad.a)
-            W.W.ati(W.ad.F)
-            W.W.ati(W.ad.s)
+            W.CommonModule.ati(W.ad.ce)
+            W.CommonModule.ati(W.ad.a)
+            W.CommonModule.ati(W.ad.F)
+            W.CommonModule.ati(W.ad.s)
 
-            W.W.ShowNotice(W.ap.fwa(), Me)
+            W.CommonModule.ShowNotice(W.ap.fwa(), Me)
         End If
 
     End Sub

@@ -5,9 +5,9 @@ Imports System.Text
 Partial Public Class FormRewriteCard
 
 #Region "別名"
-    ''' <summary>共通処理 (W.W)</summary>
+    ''' <summary>共通処理 (W.CommonModule)</summary>
     Private NotInheritable Class Common
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     ''' <summary>カードリーダライタ (AbsControl)</summary>

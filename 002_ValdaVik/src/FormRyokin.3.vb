@@ -187,7 +187,7 @@ Partial Public Class FormRyokin
                 cn.Dispose()
             End If
         End Try
-        W.W.SetRegValue_System(W.ad.REG_NAME_RYOKIN_TEMP_UPDATE, "")
+        W.CommonModule.SetRegValue_System(W.ad.REG_NAME_RYOKIN_TEMP_UPDATE, "")
 
     End Sub
 

@@ -249,11 +249,11 @@ Partial Public Class FormRyokin
 #Region "Handles - Button"
 
     Private Sub btn_add_item_Click(sender As Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
         ' A new record is added under the selected category.
         Dim dlg As DialogRyokinAddEdit = New DialogRyokinAddEdit(dt_ryokin_category, dt_ryokin, c1fg_category.Row)
         If dlg.ShowDialog() = DialogResult.OK Then
-            Global.W.W.ShowNotice(CStr(Global.W.ap.fiy()), Me)
+            Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.fiy()), Me)
             ' The list is reloaded so the new record shows up before it is searched for.
             a(c1fg_category.Row)
             Dim find_row As Integer = c1fg_ryokin.FindRow(CStr(dlg.RyokinNo), c1fg_ryokin.Rows.Fixed, c1fg_ryokin.Cols(CStr(Global.W.ap.erb())).Index, True)
@@ -282,7 +282,7 @@ Partial Public Class FormRyokin
     End Sub
 
     Private Sub btn_edit_item_Click(sender As Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
-        Global.W.W.EraseNotice()
+        Global.W.CommonModule.EraseNotice()
         If c1fg_ryokin.Row >= c1fg_ryokin.Rows.Fixed Then
             ' Integer division rounds the row down to the first row of its pair, where the number
             ' is read: row 7 gives 6. This holds in both modes.
@@ -292,7 +292,7 @@ Partial Public Class FormRyokin
                 ' The form's table is replaced by a copy of the dialog's table, so the shading
                 ' lookups read the edited values.
                 dt_ryokin = dlg.dt_ryokin.Copy()
-                Global.W.W.ShowNotice(CStr(Global.W.ap.fix()), Me)
+                Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.fix()), Me)
                 ' The scroll position is saved before the reload and restored after it, so the
                 ' list does not jump. Only the selection moves to the edited record.
                 Dim top_row As Integer = c1fg_ryokin.TopRow

@@ -21,7 +21,7 @@ Partial Public Class FormRyokin
     Private Sub btn_delete_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete_item.Click
         ' Clears any earlier notice first so a stale message is not left showing if the action is
         ' refused below.
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         With Me.c1fg_ryokin
             '見出し行選択時
             If (.Row < .Rows.Fixed) Then
@@ -64,14 +64,14 @@ Partial Public Class FormRyokin
             Calls.Ћ(Calls.ccnh(dt_materials), row)
 
             ' The notice is shown only after the table row has gone.
-            W.W.ShowNotice(Calls.cdpd(W.ap.fiw, rcode, W.ap.ett), Me)
+            W.CommonModule.ShowNotice(Calls.cdpd(W.ap.fiw, rcode, W.ap.ett), Me)
 
             '再表示
             Dim r1 As Integer = .Row
             ' Redrawing from the category selection rebuilds the item grid and loses the
             ' selection, so the old row index is kept and a nearby row is selected again.
             Call c1fg_category_AfterRowColChange(Me.c1fg_category.Row)
-            W.W.SelectNearRow(r1, c1fg_ryokin)
+            W.CommonModule.SelectNearRow(r1, c1fg_ryokin)
 
             ' Set only after a confirmed delete; every early return above leaves it unchanged.
             is_changed = True
@@ -108,20 +108,20 @@ Partial Public Class FormRyokin
 
     '将軍データコピー＆挿入
     Private Sub btn_ins_copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ins_copy.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         '選択された将軍情報で将軍データをコピー＆挿入する；このメソッド内でデータテーブルを更新したら良い
         Dim dlg_ins_copy As New DialogRyokinCopyIns(dt_category, dt_materials)
         Dim result As DialogResult = Calls.ccnu(dlg_ins_copy)
         ' Only OK redraws the grid; any other result leaves the screen as it was.
         If result <> DialogResult.OK Then Return
-        W.W.ShowNotice(W.ap.fis, Me)
+        W.CommonModule.ShowNotice(W.ap.fis, Me)
         Call c1fg_category_AfterRowColChange(Me.c1fg_category.Row)
     End Sub
 
     'ボタン：ファイル入出力
     Private Sub btn_file_io_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_file_io.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         'ファイル入出力の選択画面表示
         Dim dlg As New DialogRyokinFile(c1fg_category.Row, dt_category, dt_materials)
         Calls.cdta(dlg, Me)
@@ -139,7 +139,7 @@ Partial Public Class FormRyokin
 
     'ボタン：印刷
     Private Sub btn_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_print.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         '印刷設定画面
         Dim dlgp As New DialogRyokinPrintSetting(Me.c1fg_category.Row, dt_category, dt_materials)
         Calls.cdtb(dlgp, Me)
@@ -414,7 +414,7 @@ Partial Public Class FormRyokin
         Else
             s2 = W.ap.bhr
         End If
-        W.W.SetRegValue(W.ap.ciw, W.ap.fho, Calls.cdpf(s1, W.ap.dys, s2))
+        W.CommonModule.SetRegValue(W.ap.ciw, W.ap.fho, Calls.cdpf(s1, W.ap.dys, s2))
     End Sub
 #End Region
 

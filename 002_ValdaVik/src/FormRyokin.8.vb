@@ -280,7 +280,7 @@ Partial Public Class FormRyokin
             Using doc As New System.Drawing.Printing.PrintDocument()
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
-                        Dim font As New Font(W.W.FONT_NAME_DEFAULT, 9)
+                        Dim font As New Font(W.CommonModule.FONT_NAME_DEFAULT, 9)
                         Dim y As Single = e.MarginBounds.Top
                         Do While row_index < dt.Rows.Count AndAlso y + font.Height <= e.MarginBounds.Bottom
                             Dim line As String = String.Join("  ", dt.Rows(row_index).ItemArray.Select(Function(o) Convert.ToString(o)))

@@ -209,7 +209,7 @@ Partial Public Class FormRyokin
 
     ''' <summary>文字列のバイト数 (Shift_JIS)</summary>
     Private Shared Function GetByteCount(ByVal value As String) As Integer
-        Return W.W.GetLenBByTextBox(value)
+        Return W.CommonModule.GetLenBByTextBox(value)
     End Function
 
 #End Region

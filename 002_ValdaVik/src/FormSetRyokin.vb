@@ -33,8 +33,8 @@ Public Class FormSetRyokin
 
         'デバイス依存の設定とレイアウトの復元
         'フォントサイズを紐づけてから
-        Call W.W.SetC1FlexGridBase(c1fg_specset)
-        Call W.W.SetC1FlexGridBase(c1fg_specset_data)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_specset)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_specset_data)
 
         Call Show_specset()
 
@@ -50,7 +50,7 @@ Public Class FormSetRyokin
     '---------------------------
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         '確定
         If MessageBox.Show(ap.Pub_Msg.MSG_QUESITON012, ap.Pub_Msg.MSG_TITLE_DEFAULT, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
@@ -117,7 +117,7 @@ Public Class FormSetRyokin
     '---------------------------
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         ' With nothing changed, the dialog closes without asking.
         If flag_changed Then
@@ -237,7 +237,7 @@ Public Class FormSetRyokin
         ' The grid is rebuilt only on OK; the new set is taken to be the last grid row.
         If fm.ShowDialog(Me) = DialogResult.OK Then
 
-            Call W.W.ShowNotice(ap.Pub_Msg.MSG_ADD_COMPLETE, Me)
+            Call W.CommonModule.ShowNotice(ap.Pub_Msg.MSG_ADD_COMPLETE, Me)
             '転記
             Call Show_specset()
             '新規作成した行へ
@@ -257,7 +257,7 @@ Public Class FormSetRyokin
         ' An edit may change the set ID, so the row is found by fm.specset_id_new, not by the old
         ' SET_ID.
         If fm.ShowDialog(Me) = DialogResult.OK Then
-            Call W.W.ShowNotice(ap.Pub_Msg.MSG_EDIT_COMPLETE, Me)
+            Call W.CommonModule.ShowNotice(ap.Pub_Msg.MSG_EDIT_COMPLETE, Me)
             '転記
             Call Show_specset()
             '該当行へ
@@ -289,7 +289,7 @@ Public Class FormSetRyokin
                 If CInt(tb_specset_data.Rows(idx).Item(ap.Com_Col.SET_ID)) = SET_ID Then tb_specset_data.Rows.RemoveAt(idx)
             Next
             '転記
-            Call W.W.ShowNotice(SET_NAME & ap.Str_Double & ap.Str_LAngle & SET_ID & ap.Str_RAngle & ap.Pub_Msg.MSG_DELETE_COMPLETE, Me)
+            Call W.CommonModule.ShowNotice(SET_NAME & ap.Str_Double & ap.Str_LAngle & SET_ID & ap.Str_RAngle & ap.Pub_Msg.MSG_DELETE_COMPLETE, Me)
             Call Show_specset()
             flag_changed = True
         End If

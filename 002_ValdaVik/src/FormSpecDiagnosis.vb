@@ -25,16 +25,16 @@ Public Class FormSpecDiagnosis
     Private Sub btn_general_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_general.Click
         ' The notice is cleared even on cancel; only OK shows a new one, labelled with the button
         ' text.
-        gcls_DataCustomer.EraseNotice()
+        CommonModule.EraseNotice()
         If (New DialogSpecDiagList(FormSpecDiagnosis.DIAG_TYPE.General)).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            gcls_DataCustomer.ShowNotice(Me.btn_general.Text, Me)
+            CommonModule.ShowNotice(Me.btn_general.Text, Me)
         End If
     End Sub
 
     Private Sub btn_anicom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_anicom.Click
-        gcls_DataCustomer.EraseNotice()
+        CommonModule.EraseNotice()
         If (New DialogSpecDiagList(FormSpecDiagnosis.DIAG_TYPE.Anicom)).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            gcls_DataCustomer.ShowNotice(Me.btn_anicom.Text, Me)
+            CommonModule.ShowNotice(Me.btn_anicom.Text, Me)
         End If
     End Sub
 End Class

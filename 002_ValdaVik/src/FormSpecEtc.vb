@@ -14,31 +14,31 @@ Public Class FormSpecEtc
         ' untouched.
         If (New DialogSpecEtcCreditCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.W.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
             ' Only the credit-card dialog also reloads the credit-card table.
-            W.W.ReLoadTables(W.ad.MST_CREDITCARD)
-            W.W.ShowNotice(W.ap.eqa, Me)
+            W.CommonModule.ReLoadTables(W.ad.MST_CREDITCARD)
+            W.CommonModule.ShowNotice(W.ap.eqa, Me)
         End If
     End Sub
     Private Sub btn_tax_Click(sender As Object, e As EventArgs) Handles btn_tax.Click
         If (New DialogSpecEtcTax).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.W.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
-            W.W.ShowNotice(W.ap.epz, Me)
+            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ShowNotice(W.ap.epz, Me)
         End If
     End Sub
     Private Sub btn_spec_attending_Click(sender As Object, e As EventArgs) Handles btn_spec_attending.Click
         If (New DialogSpecEtcByAttending).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.W.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
-            W.W.ShowNotice(W.ap.epy, Me)
+            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ShowNotice(W.ap.epy, Me)
         End If
     End Sub
     Private Sub btn_pt_Click(sender As Object, e As EventArgs) Handles btn_pt.Click
         If (New DialogSpecEtcPoint).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.W.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
-            W.W.ShowNotice(W.ap.epx, Me)
+            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ShowNotice(W.ap.epx, Me)
         End If
     End Sub
     Private Sub btn_close_Click(sender As Object, e As EventArgs) Handles btn_close.Click
@@ -86,8 +86,8 @@ Public Class FormSpecEtc
             If retP = True Then
                 Using ds As New DialogSpecEtcLog
                     If ds.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                        W.W.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
-                        W.W.ShowNotice(W.ap.epw, Me)
+                        W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+                        W.CommonModule.ShowNotice(W.ap.epw, Me)
                     End If
                 End Using
             End If

@@ -15,9 +15,9 @@ Public Class FormSpecPrtSetting
     Private Sub btn_prt_setting_Click(sender As Object, e As EventArgs) Handles btn_prt_setting.Click
         ' Only OK flags changes, and both print settings and print positions are flagged together.
         If (New DialogSpecPrtStyle).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            VS.SetUseStatus(Tbl.MST_PRT_SETTING)
-            VS.SetUseStatus(Tbl.MST_PRT_POS)
-            VS.ShowNotice(C_MSG_NO.SAVED, Me)
+            CommonModule.ati(Tbl.MST_PRT_SETTING)
+            CommonModule.ati(Tbl.MST_PRT_POS)
+            CommonModule.ShowNotice(C_MSG_NO.SAVED, Me)
         End If
 
     End Sub
@@ -31,7 +31,7 @@ Public Class FormSpecPrtSetting
     Private Sub btn_spec_co_Click(sender As Object, e As EventArgs) Handles btn_spec_co.Click
         ' Unlike the print layout path, no table is flagged here.
         If (New DialogSpecPrtSpecCo).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            VS.ShowNotice(C_MSG_NO.SAVED_ALSO_GERM, Me)
+            CommonModule.ShowNotice(C_MSG_NO.SAVED_ALSO_GERM, Me)
         End If
 
     End Sub
@@ -44,7 +44,7 @@ Public Class FormSpecPrtSetting
     ''' <remarks></remarks>
     Private Sub btn_receipt_proviso_Click(sender As Object, e As EventArgs) Handles btn_receipt_proviso.Click
         If (New DialogSpecPrtRcptProviso).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            VS.ShowNotice(C_MSG_NO.SAVED_ALSO_RECEIPT, Me)
+            CommonModule.ShowNotice(C_MSG_NO.SAVED_ALSO_RECEIPT, Me)
         End If
 
     End Sub

@@ -102,7 +102,7 @@ Partial Class FormVetStaff
     ''' 一覧から消えた獣医を削除するSQL (IDのリストが空なら空文字)。値はパラメータで渡す
     ''' </summary>
     Private Function delete_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.W.DeleteByIdsSql(cmd, ad.MST_VET, ripSRC.vet_id, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_VET, ripSRC.vet_id, ids)
     End Function
 
     ''' <summary>
@@ -132,7 +132,7 @@ Partial Class FormVetStaff
     ''' 一覧から消えたスタッフを削除するSQL (IDのリストが空なら空文字)
     ''' </summary>
     Private Function staff_delete_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.W.DeleteByIdsSql(cmd, ad.MST_STAFF, ripSRC.staff_id, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_STAFF, ripSRC.staff_id, ids)
     End Function
 
     ''' <summary>

@@ -515,7 +515,7 @@ REJECT_ERR_EXIT:
             'wait status
             dispStatus.Text = CStr(ap.daf)
             Application.DoEvents()
-            W.Sleep(500)
+            CommonModule.Sleep(500)
 
             sRet = CRWLReadStatus(ByRes(0))
             If sRet <> CRW_SUCCESS Then
@@ -575,7 +575,7 @@ REJECT_ERR_EXIT:
             btn_cancel.Enabled = True
             btn_close.Enabled = False
 
-            W.Sleep(500)
+            CommonModule.Sleep(500)
 
             While ByRes(2) = RSP3WaitCard      'カード待ち状態
                 '

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
 #Region "定数"
 

@@ -1,8 +1,8 @@
-' W.W: the conversions and checks of values the screens call (byte counts, numbers, Excel dates, DBNull).
+' W.CommonModule: the conversions and checks of values the screens call (byte counts, numbers, Excel dates, DBNull).
 Imports System.Text
 
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
         ''' <summary>
         ''' 文字列のバイト数 (Shift_JIS)

@@ -1,6 +1,6 @@
-' W.W: the product type, the version mode of the system and whether a file can be opened.
+' W.CommonModule: the product type, the version mode of the system and whether a file can be opened.
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
         ''' <summary>
         ''' 製品の種類を取得する (GetProductType と同じ)

@@ -1,9 +1,9 @@
-' W.W: the handlers the screens join to their text boxes and combo boxes, under the names each screen uses
+' W.CommonModule: the handlers the screens join to their text boxes and combo boxes, under the names each screen uses
 ' (select all on entry, IME mode, Enter as TAB, key checks and byte limits, full and half width).
 Imports System.Text
 
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
 #Region "テキストボックス (フォーカス取得)"
 

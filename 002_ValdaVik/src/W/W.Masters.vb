@@ -1,7 +1,7 @@
-' W.W: the master helpers the screens call: reloading a master after an update, the delete SQL for the rows
+' W.CommonModule: the master helpers the screens call: reloading a master after an update, the delete SQL for the rows
 ' gone from a list, the fee name and price of a fee number.
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
         ''' <summary>
         ''' マスタ更新後の再読込 (ati と同じ)

@@ -1,6 +1,6 @@
-' W.W: the message boxes and notices the screens call.
+' W.CommonModule: the message boxes and notices the screens call.
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
         ''' <summary>
         ''' メッセージを表示する (音を鳴らさない: アイコンなしの MessageBox)

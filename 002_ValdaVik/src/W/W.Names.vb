@@ -1,60 +1,60 @@
 Namespace Global.W
-    ' The callers name W.W's helpers, the main connection and some table names also as W.Name: this module
-    ' makes those names reach W.W and W.ad.
+    ' The callers name CommonModule's helpers, the main connection and some table names also as W.Name: this module
+    ' makes those names reach W.CommonModule and W.ad.
     Friend Module WNames
         Public Sub ShowNotice(msg As String, parent As System.Windows.Forms.Form)
-            W.ShowNotice(msg, parent)
+            CommonModule.ShowNotice(msg, parent)
         End Sub
         Public Sub ShowNotice(msg As String, parent As System.Windows.Forms.Form, time_fadein As Integer, time_fadeout As Integer, time_disp As Integer)
-            W.ShowNotice(msg, parent, time_fadein, time_fadeout, time_disp)
+            CommonModule.ShowNotice(msg, parent, time_fadein, time_fadeout, time_disp)
         End Sub
         Public Sub EraseNotice()
-            W.EraseNotice()
+            CommonModule.EraseNotice()
         End Sub
         Public Sub ChangeControlBackColor_Enter(sender As Object, e As System.EventArgs)
-            W.ChangeControlBackColor_Enter(sender, e)
+            CommonModule.ChangeControlBackColor_Enter(sender, e)
         End Sub
         Public Sub ChangeControlBackColor_Leave(sender As Object, e As System.EventArgs)
-            W.ChangeControlBackColor_Leave(sender, e)
+            CommonModule.ChangeControlBackColor_Leave(sender, e)
         End Sub
         Public Sub TextBoxTextChangedCheck(sender As Object, e As System.EventArgs)
-            W.TextBoxTextChangedCheck(sender, e)
+            CommonModule.TextBoxTextChangedCheck(sender, e)
         End Sub
         Public Sub InputControlNumeric(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.InputControlNumeric(sender, e)
+            CommonModule.InputControlNumeric(sender, e)
         End Sub
         Public Sub SetC1FlexGridBase(ByRef flex As C1.Win.C1FlexGrid.C1FlexGrid)
-            W.SetC1FlexGridBase(flex)
+            CommonModule.SetC1FlexGridBase(flex)
         End Sub
         Public Sub SetC1RowGlyph(c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
-            W.SetC1RowGlyph(c1fg)
+            CommonModule.SetC1RowGlyph(c1fg)
         End Sub
         Public Sub SelectNearRow(idx As Integer, c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
-            W.SelectNearRow(idx, c1fg)
+            CommonModule.SelectNearRow(idx, c1fg)
         End Sub
         Public Sub ati(tblname As String)
-            W.ati(tblname)
+            CommonModule.ati(tblname)
         End Sub
         Public Function GetRegValue_System(valueName As String, defaultValue As String) As String
-            Return W.GetRegValue_System(valueName, defaultValue)
+            Return CommonModule.GetRegValue_System(valueName, defaultValue)
         End Function
         Public Function GetImageDataBytes(filepath As String) As Byte()
-            Return W.GetImageDataBytes(filepath)
+            Return CommonModule.GetImageDataBytes(filepath)
         End Function
         Public Function GetAvailableSerialPort() As List(Of String)
-            Return W.GetAvailableSerialPort()
+            Return CommonModule.GetAvailableSerialPort()
         End Function
         Public Sub TextBoxByteSizeLimit(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.TextBoxByteSizeLimit(sender, e)
+            CommonModule.TextBoxByteSizeLimit(sender, e)
         End Sub
         Public Sub ati(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.ati(sender, e)
+            CommonModule.ati(sender, e)
         End Sub
         Public Function 不發出聲音作業完成並顯示要顯示的訊息視窗(ByVal text As String) As System.Windows.Forms.DialogResult
-            Return W.不發出聲音作業完成並顯示要顯示的訊息視窗(text)
+            Return CommonModule.不發出聲音作業完成並顯示要顯示的訊息視窗(text)
         End Function
         Public Function 不發出聲音作業完成並顯示要顯示的訊息視窗(ByVal text As String, ByVal caption As String, ByVal buttons As System.Windows.Forms.MessageBoxButtons, ByVal icon As System.Windows.Forms.MessageBoxIcon) As System.Windows.Forms.DialogResult
-            Return W.不發出聲音作業完成並顯示要顯示的訊息視窗(text, caption, buttons, icon)
+            Return CommonModule.不發出聲音作業完成並顯示要顯示的訊息視窗(text, caption, buttons, icon)
         End Function
         Public ReadOnly Property cn As String
             Get
@@ -67,28 +67,28 @@ Namespace Global.W
             End Get
         End Property
         Public Sub TextBoxEnter(sender As Object, e As System.EventArgs)
-            W.TextBoxEnter(sender, e)
+            CommonModule.TextBoxEnter(sender, e)
         End Sub
         Public Sub TextBoxEnterEvent(sender As Object, e As System.EventArgs)
-            W.TextBoxEnterEvent(sender, e)
+            CommonModule.TextBoxEnterEvent(sender, e)
         End Sub
         Public Sub ChangeControlBackColor_Enter_second(sender As Object, e As System.EventArgs)
-            W.ChangeControlBackColor_Enter_second(sender, e)
+            CommonModule.ChangeControlBackColor_Enter_second(sender, e)
         End Sub
         Public Sub InputControlKatakana(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.InputControlKatakana(sender, e)
+            CommonModule.InputControlKatakana(sender, e)
         End Sub
         Public Sub CheckHalfTextWithCancel(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.CheckHalfTextWithCancel(sender, e)
+            CommonModule.CheckHalfTextWithCancel(sender, e)
         End Sub
         Public Sub ChangeControlBackColor_KeyPress_HanksuAlpah(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.ChangeControlBackColor_KeyPress_HanksuAlpah(sender, e)
+            CommonModule.ChangeControlBackColor_KeyPress_HanksuAlpah(sender, e)
         End Sub
         Public Sub ReLoadTables(tblname As String)
-            W.ReLoadTables(tblname)
+            CommonModule.ReLoadTables(tblname)
         End Sub
         Public Sub ath(sender As Object, e As System.EventArgs)
-            W.ath(sender, e)
+            CommonModule.ath(sender, e)
         End Sub
         ' メイン DB の接続文字列 (W.ad.W)
         Public ReadOnly Property DB_ConnectString As String
@@ -97,10 +97,10 @@ Namespace Global.W
             End Get
         End Property
         Public Sub SelectAllText_EnterClick(sender As Object, e As System.EventArgs)
-            W.SelectAllText_EnterClick(sender, e)
+            CommonModule.SelectAllText_EnterClick(sender, e)
         End Sub
         Public Sub KeyPress_JanStexCheck(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            W.KeyPress_JanStexCheck(sender, e)
+            CommonModule.KeyPress_JanStexCheck(sender, e)
         End Sub
         ' メイン DB の接続文字列 (W.ad.W)
         Public ReadOnly Property DB As String
@@ -121,7 +121,7 @@ Namespace Global.W
         ' 患者テーブル (診療側、検査評価の既定値は PTID -9999 の行)
         Public Const SYS_PATIENTS As String = "SYS_PATIENTS"
         Public Function bcd() As ad.ProductType
-            Return W.bcd()
+            Return CommonModule.bcd()
         End Function
         ''' <summary>
         ''' 通知を表示する。caption の画面が閉じるところなので、その呼び出し元の上に出す
@@ -129,7 +129,7 @@ Namespace Global.W
         Public Sub ShowNotice(msg As String, caption As String)
             For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
                 If f.Text = caption Then
-                    W.ShowNotice(msg, If(f.Owner, f))
+                    CommonModule.ShowNotice(msg, If(f.Owner, f))
                     Exit Sub
                 End If
             Next

@@ -14,7 +14,7 @@ Imports Peaks.Common64
 
 
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
 #Region "変数"
         Public Shared WithEvents frm_notice As FormNotice
