@@ -21,7 +21,7 @@ Public Class DialogCustDmUserDef
         Me.Init_textBox(Me.tbx_userdef2_date)
 
         Using adp As New SqlDataAdapter( _
-           W.ap.bcw() & W.ad.MST_DM_USERDEF, W.ad.W)
+           W.ap.bcw() & W.ClsConst.MST_DM_USERDEF, W.ClsConst.CONN_STR_1)
 
             Call adp.Fill(Me.dtUserDef)
         End Using
@@ -133,7 +133,7 @@ Public Class DialogCustDmUserDef
                 ' UPDATE文の作成
                 Dim sbSql As New StringBuilder
 
-                sbSql.Append(W.ap.bgc() & W.ad.MST_DM_USERDEF)
+                sbSql.Append(W.ap.bgc() & W.ClsConst.MST_DM_USERDEF)
                 sbSql.Append(W.ap.kam() & Me.tbx_dm1.Text.Replace("'", "''") & W.ap.bcr())
                 sbSql.Append(W.ap.kan() & Me.tbx_dm2.Text.Replace("'", "''") & W.ap.bcr())
                 sbSql.Append(W.ap.kao() & Me.tbx_userdef1_name.Text.Replace("'", "''") & W.ap.bcr())
@@ -148,7 +148,7 @@ Public Class DialogCustDmUserDef
                 sbSql.Append(W.ap.bcv())
 
                 'UPDATEの実行
-                Using sqlCon As New SqlClient.SqlConnection(W.ad.W)
+                Using sqlCon As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                     sqlCon.Open()
                     Call New SqlClient.SqlCommand(sbSql.ToString(), sqlCon).ExecuteNonQuery()
                 End Using
@@ -181,11 +181,11 @@ Public Class DialogCustDmUserDef
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub addColumnIfNeeded()
-        Dim tbl_name As String = W.ad.MST_DM_USERDEF
+        Dim tbl_name As String = W.ClsConst.MST_DM_USERDEF
         Dim clm_name As String = ""
 
         Try
-            Using sqlCon As New SqlClient.SqlConnection(W.ad.W)
+            Using sqlCon As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 sqlCon.Open()
                 Dim sqlCmd As SqlClient.SqlCommand = sqlCon.CreateCommand()
 

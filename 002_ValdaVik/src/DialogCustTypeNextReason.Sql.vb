@@ -7,7 +7,7 @@ Partial Class DialogCustTypeNextReason
     ''' 一覧から消えた顧客類別を削除するSQL (IDのリストが空なら空文字)。値はパラメータで渡す
     ''' </summary>
     Private Function CreateDeleteForCustType(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_CUSTTYPE, My.Resources.ap.cnd, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ClsConst.MST_CUSTTYPE, My.Resources.ap.cnd, ids)
     End Function
 
     ''' <summary>
@@ -18,7 +18,7 @@ Partial Class DialogCustTypeNextReason
         Dim sb As New Text.StringBuilder()
         For i As Integer = 0 To ids.Count - 1
             Dim row As DataRow = ms_custtype.Select(String.Concat(My.Resources.ap.jyg, ids(i)))(0)
-            sb.Append("UPDATE " & ad.MST_CUSTTYPE & " SET ")
+            sb.Append("UPDATE " & ClsConst.MST_CUSTTYPE & " SET ")
             sb.Append(My.Resources.ap.cne & " = @name" & i)
             sb.Append(", " & My.Resources.ap.cnf & " = @border" & i)
             sb.Append(", " & My.Resources.ap.cmw & " = @color" & i)
@@ -37,7 +37,7 @@ Partial Class DialogCustTypeNextReason
     ''' 一覧から消えた次回理由を削除するSQL (IDのリストが空なら空文字)
     ''' </summary>
     Private Function CreateDeleteForNextReason(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_NEXT_REASON, My.Resources.ap.cmn, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ClsConst.MST_NEXT_REASON, My.Resources.ap.cmn, ids)
     End Function
 
     ''' <summary>
@@ -48,7 +48,7 @@ Partial Class DialogCustTypeNextReason
         Dim sb As New Text.StringBuilder()
         For i As Integer = 0 To ids.Count - 1
             Dim row As DataRow = ms_next_reason.Select(String.Concat(My.Resources.ap.jxx, ids(i)))(0)
-            sb.Append("UPDATE " & ad.MST_NEXT_REASON & " SET ")
+            sb.Append("UPDATE " & ClsConst.MST_NEXT_REASON & " SET ")
             sb.Append(My.Resources.ap.cmo & " = @name" & i)
             sb.Append(", " & My.Resources.ap.cmp & " = @sort" & i)
             sb.Append(" WHERE " & My.Resources.ap.cmn & " = @id" & i & ";")

@@ -28,7 +28,7 @@ Public Class DialogCustTypeNextReason
         W.CommonModule.SetC1FlexGridBase(c1fg_next_reason)
         W.CommonModule.SetC1RowGlyph(c1fg_next_reason)
 
-        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ad.MST_CUSTTYPE), ad.W)
+        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ClsConst.MST_CUSTTYPE), ClsConst.CONN_STR_1)
             sqlAdapter.Fill(ms_custtype)
         End Using
         ' Seed the five default categories when the table is empty, then read it again so the rows
@@ -36,11 +36,11 @@ Public Class DialogCustTypeNextReason
         If ms_custtype.Rows.Count = 0 Then
             '顧客類別がない場合は基本値を設定する
             CreateInitialMstData()
-            Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ad.MST_CUSTTYPE), ad.W)
+            Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ClsConst.MST_CUSTTYPE), ClsConst.CONN_STR_1)
                 sqlAdapter.Fill(ms_custtype)
             End Using
         End If
-        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ad.MST_NEXT_REASON), ad.W)
+        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ClsConst.MST_NEXT_REASON), ClsConst.CONN_STR_1)
             sqlAdapter.Fill(ms_next_reason)
         End Using
 
@@ -61,12 +61,12 @@ Public Class DialogCustTypeNextReason
     Private Sub SetGrid(ByVal c1f As C1.Win.C1FlexGrid.C1FlexGrid)
         With c1f
             .SelectionMode = C1.Win.C1FlexGrid.SelectionModeEnum.Row
-            .Styles.Fixed.BackColor = ad.colorB4
+            .Styles.Fixed.BackColor = ClsConst.colorB4
             .Styles.Fixed.ForeColor = Color.White
             .Styles.Fixed.Border.Color = SystemColors.ControlDarkDark
-            .Styles.Highlight.BackColor = ad.colorG2
+            .Styles.Highlight.BackColor = ClsConst.colorG2
             .Styles.Highlight.ForeColor = Color.Black
-            .Styles.Highlight.Border.Color = ad.colorG2
+            .Styles.Highlight.Border.Color = ClsConst.colorG2
             .FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             .Styles.Normal.BackColor = Color.White
             .Styles.Normal.Border.Color = Color.White
@@ -588,17 +588,17 @@ Public Class DialogCustTypeNextReason
         'VRでは顧客区分は5あったが7でも5を最大数としてシステムを作ってあるので5で基本作成
         Dim insertQuery As New Text.StringBuilder()
         insertQuery.Append(String.Format( _
-            My.Resources.ap.jyy, ad.MST_CUSTTYPE, My.Resources.ap.cnj, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.bhs))
+            My.Resources.ap.jyy, ClsConst.MST_CUSTTYPE, My.Resources.ap.cnj, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.bhs))
         insertQuery.Append(String.Format( _
-            My.Resources.ap.jyy, ad.MST_CUSTTYPE, My.Resources.ap.cnk, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.biv))
+            My.Resources.ap.jyy, ClsConst.MST_CUSTTYPE, My.Resources.ap.cnk, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.biv))
         insertQuery.Append(String.Format( _
-            My.Resources.ap.jyy, ad.MST_CUSTTYPE, My.Resources.ap.cnl, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.biw))
+            My.Resources.ap.jyy, ClsConst.MST_CUSTTYPE, My.Resources.ap.cnl, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.biw))
         insertQuery.Append(String.Format( _
-            My.Resources.ap.jyy, ad.MST_CUSTTYPE, My.Resources.ap.cnm, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.cwy))
+            My.Resources.ap.jyy, ClsConst.MST_CUSTTYPE, My.Resources.ap.cnm, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.cwy))
         insertQuery.Append(String.Format( _
-            My.Resources.ap.jyy, ad.MST_CUSTTYPE, My.Resources.ap.cnn, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.ecf))
+            My.Resources.ap.jyy, ClsConst.MST_CUSTTYPE, My.Resources.ap.cnn, My.Resources.ap.bhr, My.Resources.ap.bhr, My.Resources.ap.ecf))
 
-        Using con As New SqlConnection(ad.W)
+        Using con As New SqlConnection(ClsConst.CONN_STR_1)
             Dim cmd As SqlCommand = con.CreateCommand
             con.Open()
             ' A failed insert is shown and swallowed, so Load still refills ms_custtype with
@@ -665,7 +665,7 @@ Public Class DialogCustTypeNextReason
         Me.CreateInsertUpdateDeleteMstDataIDs_next(update_next_reason_ids, delete_next_reason_ids)
 
         'マスタデータ同期処理
-        Using conn As New SqlConnection(ad.W)
+        Using conn As New SqlConnection(ClsConst.CONN_STR_1)
             Dim sqlCommand As SqlCommand = conn.CreateCommand
             conn.Open()
 
@@ -736,7 +736,7 @@ Public Class DialogCustTypeNextReason
 
         'マスタ管理テーブルから現在登録されているデータを取得
         Dim table_current_custtype As New DataTable
-        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ad.MST_CUSTTYPE), ad.W)
+        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ClsConst.MST_CUSTTYPE), ClsConst.CONN_STR_1)
             sqlAdapter.Fill(table_current_custtype)
         End Using
 
@@ -761,7 +761,7 @@ Public Class DialogCustTypeNextReason
 
         'マスタ管理テーブルから現在登録されているデータを取得
         Dim table_current_next_reason As New DataTable
-        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ad.MST_NEXT_REASON), ad.W)
+        Using sqlAdapter As New SqlDataAdapter(String.Concat(My.Resources.ap.bcw, ClsConst.MST_NEXT_REASON), ClsConst.CONN_STR_1)
             sqlAdapter.Fill(table_current_next_reason)
         End Using
 
@@ -796,7 +796,7 @@ Public Class DialogCustTypeNextReason
             Dim color_border As Integer = CType(row_custtype.Item(My.Resources.ap.cmw), Integer)
             Dim print_order As Integer = CType(row_custtype.Item(My.Resources.ap.cng), Integer)
 
-            insertQuery.Append(String.Concat(My.Resources.ap.bcn, ad.MST_CUSTTYPE))
+            insertQuery.Append(String.Concat(My.Resources.ap.bcn, ClsConst.MST_CUSTTYPE))
             insertQuery.Append(My.Resources.ap.jyc)
             insertQuery.Append(My.Resources.ap.jyd)
             insertQuery.Append(My.Resources.ap.jye)
@@ -827,7 +827,7 @@ Public Class DialogCustTypeNextReason
             Dim next_reason_name As String = CType(row_nextreason.Item(My.Resources.ap.cmo), String)
             Dim print_order As Integer = CType(row_nextreason.Item(My.Resources.ap.cmp), Integer)
 
-            insertQuery.Append(String.Concat(My.Resources.ap.bcn, ad.MST_NEXT_REASON))
+            insertQuery.Append(String.Concat(My.Resources.ap.bcn, ClsConst.MST_NEXT_REASON))
             insertQuery.Append(My.Resources.ap.jxv)
             insertQuery.Append(My.Resources.ap.jxw)
             insertQuery.Append(My.Resources.ap.bcq)

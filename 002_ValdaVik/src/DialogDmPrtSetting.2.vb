@@ -5,7 +5,7 @@ Partial Class DialogDmPrtSetting
         Friend NotInheritable Class DM
             Friend Shared ReadOnly Property POSTCARD As String
                 Get
-                    Return Global.W.ad.POSTCARD
+                    Return Global.W.ClsConst.POSTCARD
                 End Get
             End Property
         End Class

@@ -217,7 +217,7 @@ Partial Public Class DialogEkarteInquiryTpl
         Friend NotInheritable Class DbConfig
             Friend Shared ReadOnly Property ConnectionString() As String
                 Get
-                    Return Global.W.ad.W
+                    Return Global.W.ClsConst.CONN_STR_1
                 End Get
             End Property
             Friend Shared ReadOnly Property DbPrefix() As String

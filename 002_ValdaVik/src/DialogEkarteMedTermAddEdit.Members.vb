@@ -1,5 +1,5 @@
 ' DialogEkarteMedTermAddEdit: the handlers its constructors wire and the names it uses.
-' The term columns are those of the table FormEkarteMedicalTerm hands in; fees come from W.ad.MST_RYOKIN.
+' The term columns are those of the table FormEkarteMedicalTerm hands in; fees come from W.ClsConst.MST_RYOKIN.
 Partial Public Class DialogEkarteMedTermAddEdit
 
     ''' <summary>
@@ -39,7 +39,7 @@ Partial Public Class DialogEkarteMedTermAddEdit
         If Not IsNumeric(Me.tbx_ryokin_no.Text) Then Exit Sub
         Try
             Dim dt As New DataTable
-            Using sda As New SqlClient.SqlDataAdapter(Global.W.ad.SELECT_ & Global.W.ad.MST_RYOKIN & " WHERE " & MST_RYOKIN_NO & " = @no", Global.W.ad.W)
+            Using sda As New SqlClient.SqlDataAdapter(Global.W.ClsConst.SELECT_ & Global.W.ClsConst.MST_RYOKIN & " WHERE " & MST_RYOKIN_NO & " = @no", Global.W.ClsConst.CONN_STR_1)
                 sda.SelectCommand.Parameters.AddWithValue("@no", Me.tbx_ryokin_no.Text)
                 sda.Fill(dt)
             End Using

@@ -47,7 +47,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
         If Not IsNumeric(tbx_ryokin_no.Text) Then Exit Sub
         Try
             Dim dt As New DataTable
-            Using sda As New SqlClient.SqlDataAdapter(Global.W.ad.SELECT_ & Global.W.ad.MST_RYOKIN & " WHERE ryokin_no = @no", Global.W.ad.W)
+            Using sda As New SqlClient.SqlDataAdapter(Global.W.ClsConst.SELECT_ & Global.W.ClsConst.MST_RYOKIN & " WHERE ryokin_no = @no", Global.W.ClsConst.CONN_STR_1)
                 sda.SelectCommand.Parameters.AddWithValue("@no", tbx_ryokin_no.Text)
                 sda.Fill(dt)
             End Using

@@ -1,5 +1,5 @@
-' DialogEtcDeadDisp: the names its pieces use: CommonFunc is W.CommonModule, DbCommon the connection W.ad.W and the table
-' W.ad.MST_DEAD_LOST.
+' DialogEtcDeadDisp: the names its pieces use: CommonFunc is W.CommonModule, DbCommon the connection W.ClsConst.CONN_STR_1 and the table
+' W.ClsConst.MST_DEAD_LOST.
 Partial Class DialogEtcDeadDisp
 
 
@@ -10,12 +10,12 @@ Partial Class DialogEtcDeadDisp
     Private NotInheritable Class DbCommon
         Friend Shared ReadOnly Property ConnectionString() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_DEAD_LOST() As String
             Get
-                Return Global.W.ad.MST_DEAD_LOST
+                Return Global.W.ClsConst.MST_DEAD_LOST
             End Get
         End Property
     End Class

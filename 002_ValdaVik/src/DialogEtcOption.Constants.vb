@@ -1,5 +1,5 @@
 ' DialogEtcOption: the option text's section, key and value words, the folders it makes and the confirmation's
-' title; the confirmation message (MST0301) is the hidden table W.ap, the connection W.ad.W.
+' title; the confirmation message (MST0301) is the hidden table W.ap, the connection W.ClsConst.CONN_STR_1.
 Partial Class DialogEtcOption
 
     Private NotInheritable Class MsgOpMst
@@ -104,7 +104,7 @@ Partial Class DialogEtcOption
 
     Private Shared ReadOnly Property DB_CONNECTION() As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 End Class

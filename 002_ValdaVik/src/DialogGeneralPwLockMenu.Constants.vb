@@ -1,4 +1,4 @@
-' DialogGeneralPwLockMenu: the MST_PW columns, lock codes and SQL pieces its pieces use, the table name W.ad.MST_PW.
+' DialogGeneralPwLockMenu: the MST_PW columns, lock codes and SQL pieces its pieces use, the table name W.ClsConst.MST_PW.
 Partial Class DialogGeneralPwLockMenu
     Friend Shared ReadOnly Property str_AdminPw() As String
         Get
@@ -82,7 +82,7 @@ Partial Class DialogGeneralPwLockMenu
     End Property
     Friend Shared ReadOnly Property tbl_MST_PW() As String
         Get
-            Return Global.W.ad.MST_PW
+            Return Global.W.ClsConst.MST_PW
         End Get
     End Property
 End Class

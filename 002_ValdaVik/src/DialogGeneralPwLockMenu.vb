@@ -171,7 +171,7 @@ Public Class DialogGeneralPwLockMenu
         '戻り値
         Dim ret As Boolean = False
 
-        Dim cn As New SqlClient.SqlConnection(ad.W)
+        Dim cn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
         Using cn
             Dim cm As SqlClient.SqlCommand = cn.CreateCommand
             cn.Open()
@@ -187,7 +187,7 @@ Public Class DialogGeneralPwLockMenu
             Dim sb As New System.Text.StringBuilder
             ' The common header fragment must come first and the WHERE fragment last, with the
             ' per-column fragments in between.
-            sb.Append(String.Format(strUpdateCommon_NewFormat, tbl_MST_PW, col_UpDate, ad.MST_PW, col_UpDate))
+            sb.Append(String.Format(strUpdateCommon_NewFormat, tbl_MST_PW, col_UpDate, ClsConst.MST_PW, col_UpDate))
 
             'パスワードロックメニュー設定 csv取込
             sb.Append(String.Format(strUpdateCommon_SimpleFormat, _
@@ -256,7 +256,7 @@ Public Class DialogGeneralPwLockMenu
         '戻り値
         Dim ret As Boolean = False
 
-        Dim cn As New SqlClient.SqlConnection(ad.W)
+        Dim cn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
         Using cn
             Dim cm As SqlClient.SqlCommand = cn.CreateCommand
             cn.Open()
@@ -272,7 +272,7 @@ Public Class DialogGeneralPwLockMenu
             ' fragments that empty both passwords. It runs in one transaction, so the passwords
             ' are never cleared without the settings or the settings changed without the
             ' passwords.
-            sb.Append(String.Format(strUpdateCommon_NewFormat, tbl_MST_PW, col_UpDate, ad.MST_PW, col_UpDate))
+            sb.Append(String.Format(strUpdateCommon_NewFormat, tbl_MST_PW, col_UpDate, ClsConst.MST_PW, col_UpDate))
 
             'パスワードロックメニュー設定 csv取込
             sb.Append(String.Format(strUpdateCommon_SimpleFormat, col_csvtoriconv, str_None))

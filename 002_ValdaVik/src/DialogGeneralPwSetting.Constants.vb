@@ -1,4 +1,4 @@
-' DialogGeneralPwSetting: the messages, captions and MST_PW columns its pieces use, the connection W.ad.W, the key
+' DialogGeneralPwSetting: the messages, captions and MST_PW columns its pieces use, the connection W.ClsConst.CONN_STR_1, the key
 ' W.ad.CryptKey.
 Partial Class DialogGeneralPwSetting
     Friend Shared ReadOnly Property msg_ins() As String
@@ -63,12 +63,12 @@ Partial Class DialogGeneralPwSetting
     Private NotInheritable Class AP
         Friend Shared ReadOnly Property SQLServerConnectionString() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PW() As String
             Get
-                Return Global.W.ad.MST_PW
+                Return Global.W.ClsConst.MST_PW
             End Get
         End Property
     End Class

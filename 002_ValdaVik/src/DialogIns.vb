@@ -21,7 +21,7 @@ Partial Public Class DialogIns
             & MST_INS_PLAN & My.Resources.ap.jso _
             & Me.itype & My.Resources.ap.bcv
 
-        Using da As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(sql, ConnectionString)
+        Using da As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(sql, CONN_STR_1)
             da.Fill(Me.han)
         End Using
         W.SetC1FlexGridBase(Me.c1fg_plan)
@@ -176,7 +176,7 @@ Partial Public Class DialogIns
 
         Save_dat = False
 
-        Using cn As SqlConnection = New SqlConnection(ConnectionString)
+        Using cn As SqlConnection = New SqlConnection(CONN_STR_1)
             Dim cm As SqlCommand = cn.CreateCommand
 
             cn.Open()

@@ -2,7 +2,7 @@ Partial Class DialogKensaAgeType
 
     Private Shared ReadOnly Property CONN_STR As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 

@@ -27,7 +27,7 @@ Public Class DialogKensaItemSelect
         '===============================
         'アルファベット順データ取得
         Using da As New SqlClient.SqlDataAdapter(
-            "SELECT * FROM " & Ad.MST_BLOOD_EXAM_ITEM_MASTER & " ORDER BY kana_name", Ad.ConnectionString)
+            "SELECT * FROM " & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & " ORDER BY kana_name", ClsConst.CONN_STR_1)
 
             da.Fill(da_item_list)
         End Using

@@ -2,7 +2,7 @@ Partial Class DialogKensaUser
 
     Private Shared ReadOnly Property DB_Req As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 

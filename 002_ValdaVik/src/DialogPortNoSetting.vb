@@ -20,7 +20,7 @@ Public Class DialogPortNoSetting
         ' The style must exist before OwnerDrawCell looks it up by name.
         c1fg.Styles.Add(DialogPortNoSetting.defAppStyle).ForeColor = Color.Gray
         W.SetC1FlexGridBase(c1fg)
-        c1fg.Styles.Highlight.BackColor = ad.colorG2
+        c1fg.Styles.Highlight.BackColor = ClsConst.colorG2
         c1fg.Styles.Highlight.ForeColor = Color.Black
 
         c1fg.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None

@@ -47,7 +47,7 @@ Partial Public Class DialogPvntAntibodyExam
     Private Sub init()
         'マスタ読込
         Try
-            Using dc As New SqlConnection(Global.W.ad.W)
+            Using dc As New SqlConnection(Global.W.ClsConst.CONN_STR_1)
                 dc.Open()
 
                 Dim cmd As SqlCommand = dc.CreateCommand
@@ -162,7 +162,7 @@ Partial Public Class DialogPvntAntibodyExam
 
         'DB更新
         Try
-            Using dc As New SqlConnection(Global.W.ad.W)
+            Using dc As New SqlConnection(Global.W.ClsConst.CONN_STR_1)
                 dc.Open()
 
                 Dim cmd As SqlCommand = dc.CreateCommand

@@ -99,11 +99,11 @@ Partial Public Class DialogPvntAntibodyExam
                 '検索する料金が品種の場合
                 If num >= 10000 AndAlso num < 90000 Then
 
-                    Using cn As New SqlConnection(W.ad.W)
+                    Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                         openCon(cn)
                         Dim cm As SqlCommand = cn.CreateCommand
 
-                        cm.CommandText = CStr(W.ap.bfw()) & W.ad.MST_RYOKIN & CStr(W.ap.bfi()) & num & CStr(W.ap.bcv())
+                        cm.CommandText = CStr(W.ap.bfw()) & W.ClsConst.MST_RYOKIN & CStr(W.ap.bfi()) & num & CStr(W.ap.bcv())
 
                         ' A count above zero means the number exists.
                         res = CInt(cm.ExecuteScalar()) > 0
@@ -111,14 +111,14 @@ Partial Public Class DialogPvntAntibodyExam
                     End Using
                 ElseIf num >= 90000 Then
                     '料金番号がセットSPECセット番号の場合
-                    Using cn As New SqlConnection(W.ad.W)
+                    Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                         openCon(cn)
                         Dim cm As SqlCommand = cn.CreateCommand
                         Dim sb As New StringBuilder
-                        sb.AppendLine(CStr(W.ap.bfw()) & W.ad.MST_SPECSET & CStr(W.ap.bfm()))
-                        sb.AppendLine(CStr(W.ap.bfn()) & W.ad.MST_SPECSET_DETAIL & CStr(W.ap.bfo()))
+                        sb.AppendLine(CStr(W.ap.bfw()) & W.ClsConst.MST_SPECSET & CStr(W.ap.bfm()))
+                        sb.AppendLine(CStr(W.ap.bfn()) & W.ClsConst.MST_SPECSET_DETAIL & CStr(W.ap.bfo()))
                         sb.AppendLine(CStr(W.ap.bfp()))
-                        sb.AppendLine(CStr(W.ap.bfn()) & W.ad.MST_RYOKIN & CStr(W.ap.bfq()))
+                        sb.AppendLine(CStr(W.ap.bfn()) & W.ClsConst.MST_RYOKIN & CStr(W.ap.bfq()))
                         sb.AppendLine(CStr(W.ap.bfr()))
                         sb.AppendLine(CStr(W.ap.bfs()) & num)
                         sb.AppendLine(CStr(W.ap.bcv()))

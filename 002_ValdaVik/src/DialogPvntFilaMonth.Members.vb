@@ -41,7 +41,7 @@ Partial Public Class DialogPvntFilaMonth
     ''' </summary>
     Private Shared ReadOnly Property Df As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

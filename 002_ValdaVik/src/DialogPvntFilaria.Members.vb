@@ -86,7 +86,7 @@ Partial Public Class DialogPvntFilaria
   ''' </summary>
   Private Shared ReadOnly Property ConnectionString As String
     Get
-      Return W.ad.W
+      Return W.ClsConst.CONN_STR_1
     End Get
   End Property
   ''' <summary>

@@ -39,7 +39,7 @@ Partial Public Class DialogPvntKyoken
     ''' </summary>
     Private Shared ReadOnly Property W_DB_CONNECT_STR As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

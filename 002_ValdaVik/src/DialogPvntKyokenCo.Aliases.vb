@@ -7,12 +7,12 @@ Partial Public Class DialogPvntKyokenCo
     Private NotInheritable Class DB
         Friend Shared ReadOnly Property W As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PRT_SETTING As String
             Get
-                Return Global.W.ad.MST_PRT_SETTING
+                Return Global.W.ClsConst.MST_PRT_SETTING
             End Get
         End Property
     End Class

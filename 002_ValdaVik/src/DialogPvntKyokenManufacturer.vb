@@ -20,7 +20,7 @@ Public Class DialogPvntKyokenManufacturer
             W.CommonModule.SetC1FlexGridBase(c1fg)
             W.CommonModule.SetC1RowGlyph(c1fg)
 
-            Using cn As New SqlConnection(ad.W)
+            Using cn As New SqlConnection(ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cmd As SqlCommand = cn.CreateCommand()
                 cmd.CommandText = ap.bcw & ad.j & ap.bok
@@ -67,7 +67,7 @@ Public Class DialogPvntKyokenManufacturer
                     sb1.Append(ap.bcs & s)
                     sb1.Append(ap.bct)
                 Next
-                Using c As New SqlConnection(ad.W)
+                Using c As New SqlConnection(ClsConst.CONN_STR_1)
                     c.Open()
                     Dim cmd = c.CreateCommand()
                     ' The delete and the inserts run in one transaction, so the stored list is

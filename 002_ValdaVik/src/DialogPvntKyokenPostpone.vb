@@ -16,7 +16,7 @@ Public Class DialogPvntKyokenPostpone
             '-----------------------------------------------------------------------------
             ' データベースからのデータ取得準備
             '-----------------------------------------------------------------------------
-            Using sqlCon As New SqlClient.SqlConnection(W.ad.W)
+            Using sqlCon As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 sqlCon.Open()
                 Dim sqlCmd As SqlClient.SqlCommand = sqlCon.CreateCommand
                 sqlCmd.CommandText = W.ap.bcw() & W.ad.i & W.ap.bcx()
@@ -81,7 +81,7 @@ Public Class DialogPvntKyokenPostpone
                     sb.Append(W.ap.bct())
                 Next
 
-                Using sqlCon As New SqlClient.SqlConnection(W.ad.W)
+                Using sqlCon As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                     sqlCon.Open()
                     Dim sqlCmd As SqlClient.SqlCommand = sqlCon.CreateCommand
                     'トランザクション

@@ -2,12 +2,12 @@
 Partial Public Class DialogPvntKyokenProductName
 
     ''' <summary>
-    ''' 接続先 (W.ad.W) とテーブル名の前に付ける文字列 (既定のスキーマなので空)
+    ''' 接続先 (W.ClsConst.CONN_STR_1) とテーブル名の前に付ける文字列 (既定のスキーマなので空)
     ''' </summary>
     Private NotInheritable Class cDB
         Friend Shared ReadOnly Property ConnectStr As String
             Get
-                Return W.ad.W
+                Return W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Const DBPrefix As String = ""

@@ -41,7 +41,7 @@ Partial Public Class DialogPvntNekoKensaCo
             Return ""
         End If
         Dim query As New System.Text.StringBuilder
-        query.Append("DELETE FROM " + ad.MST_PVNT_PRT_NEKO_KENSA_CO + " WHERE " + ap.seq_ + " IN (")
+        query.Append("DELETE FROM " + ClsConst.MST_PVNT_PRT_NEKO_KENSA_CO + " WHERE " + ap.seq_ + " IN (")
         For n As Integer = 0 To delete_seqs.Count - 1
             query.Append(If(n = 0, "", ", ") + "@d" + CStr(n))
         Next
@@ -56,7 +56,7 @@ Partial Public Class DialogPvntNekoKensaCo
         Dim query As New System.Text.StringBuilder
         For n As Integer = 0 To GetNewRows(existing_seqs).Count - 1
             Dim p As String = "@n" & n & "_"
-            query.Append("INSERT INTO " + ad.MST_PVNT_PRT_NEKO_KENSA_CO)
+            query.Append("INSERT INTO " + ClsConst.MST_PVNT_PRT_NEKO_KENSA_CO)
             query.Append(" (" + ap.一般名 + ", " + ap.検査項目名 + ", " + ap.印字順 + ")")
             query.Append(" VALUES (" + p + "name, " + p + "item, " + p + "seq);")
         Next

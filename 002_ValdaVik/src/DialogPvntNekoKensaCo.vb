@@ -9,7 +9,7 @@ Public Class DialogPvntNekoKensaCo
 
 
     Private Sub DialogPvntNeko_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim adapter As New SqlDataAdapter(ad.SELECT_ + ad.MST_PVNT_PRT_NEKO_KENSA_CO, ad.W)
+        Dim adapter As New SqlDataAdapter(ClsConst.SELECT_ + ClsConst.MST_PVNT_PRT_NEKO_KENSA_CO, ClsConst.CONN_STR_1)
         Try
             adapter.Fill(dt)
         Finally
@@ -169,7 +169,7 @@ Public Class DialogPvntNekoKensaCo
         Dim insert_rows As New List(Of Integer)
         Refresh_(update_rows, insert_rows)
 
-        Using sqlconn As New SqlConnection(ad.W)
+        Using sqlconn As New SqlConnection(ClsConst.CONN_STR_1)
             Dim sqlcmd As SqlCommand = sqlconn.CreateCommand
             sqlconn.Open()
             sqlcmd.Transaction = sqlconn.BeginTransaction
@@ -213,7 +213,7 @@ Public Class DialogPvntNekoKensaCo
     Private Sub Refresh_(ByRef r_update_rows As List(Of Integer), ByRef r_insert_rows As List(Of Integer))
         Dim dt_tmp As New DataTable
 
-        Dim adapter As New SqlDataAdapter(ad.SELECT_ + ad.MST_PVNT_PRT_NEKO_KENSA_CO, ad.W)
+        Dim adapter As New SqlDataAdapter(ClsConst.SELECT_ + ClsConst.MST_PVNT_PRT_NEKO_KENSA_CO, ClsConst.CONN_STR_1)
         Try
             adapter.Fill(dt_tmp)
         Finally
@@ -238,8 +238,8 @@ Public Class DialogPvntNekoKensaCo
             Dim item As String = CStr(dr(ap.検査項目名)).Replace("'", "''")
             Dim output_seq As Integer = CType(dr(ap.印字順), Integer)
 
-            query.Append(ad.UPDATE_ + ad.MST_PVNT_PRT_NEKO_KENSA_CO)
-            query.Append(ad._SET)
+            query.Append(ClsConst.UPDATE_ + ClsConst.MST_PVNT_PRT_NEKO_KENSA_CO)
+            query.Append(ClsConst._SET)
             query.Append(ap.UPDATE_SET_1_)
             query.Append(ap.UPDATE_SET_2_)
             query.Append(ap.UPDATE_WHERE_1_)

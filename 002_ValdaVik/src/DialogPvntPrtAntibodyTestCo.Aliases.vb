@@ -1,4 +1,4 @@
-' DialogPvntPrtAntibodyTestCo: the comment table, the connection W.ad.W and W.CommonModule's grid and notice helpers under the
+' DialogPvntPrtAntibodyTestCo: the comment table, the connection W.ClsConst.CONN_STR_1 and W.CommonModule's grid and notice helpers under the
 ' names its pieces use.
 Partial Public Class DialogPvntPrtAntibodyTestCo
 
@@ -12,7 +12,7 @@ Partial Public Class DialogPvntPrtAntibodyTestCo
     ''' </summary>
     Private Shared ReadOnly Property PC As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

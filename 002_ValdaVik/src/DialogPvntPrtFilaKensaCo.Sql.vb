@@ -35,7 +35,7 @@ Partial Public Class DialogPvntPrtFilaKensaCo
         End If
 
         Dim sql As New System.Text.StringBuilder
-        sql.Append("DELETE FROM " & ad.MST_PVNT_PRT_FILA_KENSA_CO & " WHERE " & ap.ixv & " IN (")
+        sql.Append("DELETE FROM " & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO & " WHERE " & ap.ixv & " IN (")
         For i As Integer = 0 To delete_lineno_array.Count - 1
             sql.Append(If(i = 0, "", ", ") & "@d" & i)
         Next
@@ -54,7 +54,7 @@ Partial Public Class DialogPvntPrtFilaKensaCo
 
         For i As Integer = 0 To update_lineno_array.Count - 1
             Dim p As String = "@u" & i & "_"
-            sql.Append("UPDATE " & ad.MST_PVNT_PRT_FILA_KENSA_CO & " SET ")
+            sql.Append("UPDATE " & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO & " SET ")
             sql.Append(ap.ixw & " = " & p & "item, ")
             sql.Append(ap.egy & " = " & p & "name, ")
             sql.Append(ap.ixx & " = " & p & "disp")

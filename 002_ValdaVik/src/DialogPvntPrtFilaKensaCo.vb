@@ -12,7 +12,7 @@ Public Class DialogPvntPrtFilaKensaCo
     Private Sub DialogPvntPrtFilaKensa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '①データ取得
-        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ad.MST_PVNT_PRT_FILA_KENSA_CO, ad.W)
+        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO, ClsConst.CONN_STR_1)
         Try
             sda.Fill(result_DataTable)
         Finally
@@ -250,7 +250,7 @@ Public Class DialogPvntPrtFilaKensaCo
         MakeInsertOrDeleteDataList(update_lineno_array, delete_lineno_array)
 
         '①データベース接続オープン
-        Dim con As New SqlConnection(ad.W)
+        Dim con As New SqlConnection(ClsConst.CONN_STR_1)
         Try
 
             Dim cmd As SqlCommand = con.CreateCommand
@@ -310,7 +310,7 @@ Public Class DialogPvntPrtFilaKensaCo
         ByRef delete_lineno_array As System.Collections.Generic.List(Of Integer))
 
         '必要な投入データの抽出
-        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ad.MST_PVNT_PRT_FILA_KENSA_CO, ad.W)
+        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO, ClsConst.CONN_STR_1)
         Dim get_table As New DataTable
         Try
             ' The master is read again at save time, so the comparison is made against the current
@@ -349,7 +349,7 @@ Public Class DialogPvntPrtFilaKensaCo
             Dim work_name As String = CType(row(ap.egy), String)
             Dim disp_no As Integer = CType(row(ap.ixx), Integer)
 
-            sql.Append(ap.bcn & ad.MST_PVNT_PRT_FILA_KENSA_CO)                                                          'テーブル更新（update文)
+            sql.Append(ap.bcn & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO)                                                          'テーブル更新（update文)
             sql.Append(ap.jfh)                                                                                          'セット移行
             sql.Append(ap.jfi)                                                                                          '品番
             sql.Append(ap.jfj)                                                                                          '作業名

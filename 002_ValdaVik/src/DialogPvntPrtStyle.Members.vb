@@ -52,17 +52,17 @@ Partial Class DialogPvntPrtStyle
     Private NotInheritable Class ConstDB
         Friend Shared ReadOnly Property ConnectionString As String
             Get
-                Return W.ad.W
+                Return W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PRT_SETTING As String
             Get
-                Return W.ad.MST_PRT_SETTING
+                Return W.ClsConst.MST_PRT_SETTING
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PRT_POS As String
             Get
-                Return W.ad.MST_PRT_POS
+                Return W.ClsConst.MST_PRT_POS
             End Get
         End Property
     End Class

@@ -19,7 +19,7 @@ Partial Public Class DialogPvntVacChk
     ''' </summary>
     Private Shared ReadOnly Property DB_APP As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

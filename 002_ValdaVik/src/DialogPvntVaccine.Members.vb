@@ -98,7 +98,7 @@ Partial Public Class DialogPvntVaccine
     ''' </summary>
     Private Shared ReadOnly Property ConnectionString As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

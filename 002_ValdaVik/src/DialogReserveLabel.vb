@@ -29,9 +29,9 @@ Partial Public Class DialogReserveLabel
         '**********************************************
         Using da_reserve_label As New System.Data.SqlClient.SqlDataAdapter( _
                            "SELECT *" + _
-                           " FROM " + W.ad.MST_RESERVE_LABEL + _
+                           " FROM " + W.ClsConst.MST_RESERVE_LABEL + _
                            " ORDER BY kubun, no",
-                           W.ad.W)
+                           W.ClsConst.CONN_STR_1)
             da_reserve_label.Fill(dt_Reserve) '読込み
         End Using
 
@@ -233,7 +233,7 @@ Partial Public Class DialogReserveLabel
     Private Function master_reserve_label_Update() As Boolean
 
         master_reserve_label_Update = False
-        Using sqlConnection1 As New SqlClient.SqlConnection(W.ad.W)
+        Using sqlConnection1 As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
             Dim cmd As SqlClient.SqlCommand = sqlConnection1.CreateCommand
 
             sqlConnection1.Open()
@@ -242,7 +242,7 @@ Partial Public Class DialogReserveLabel
             cmd.Transaction = sqlConnection1.BeginTransaction
             Try
                 'マスタ削除
-                cmd.CommandText = "DELETE " + W.ad.MST_RESERVE_LABEL
+                cmd.CommandText = "DELETE " + W.ClsConst.MST_RESERVE_LABEL
                 ' With no WHERE clause this empties the whole table; it is rebuilt entirely from
                 ' dt_Reserve.
                 cmd.ExecuteNonQuery()
@@ -251,7 +251,7 @@ Partial Public Class DialogReserveLabel
                 Dim sql_reserve As New StringBuilder
                 ' Every save writes this fixed row (no 0, empty name, cl_no 0, sort_no 0) in
                 ' addition to the labels in dt_Reserve.
-                sql_reserve.Append("INSERT INTO " + W.ad.MST_RESERVE_LABEL)
+                sql_reserve.Append("INSERT INTO " + W.ClsConst.MST_RESERVE_LABEL)
                 sql_reserve.Append(" (no")
                 sql_reserve.Append(", name")
                 sql_reserve.Append(", cl_no")
@@ -297,7 +297,7 @@ Partial Public Class DialogReserveLabel
             Dim reserve_name As String = CStr(mst_row("name"))
             Dim cl_no As Integer = CInt(mst_row("cl_no"))
             Dim sort_no As Integer = CInt(mst_row("sort_no"))
-            LogStr.Append("INSERT INTO " + W.ad.MST_RESERVE_LABEL)
+            LogStr.Append("INSERT INTO " + W.ClsConst.MST_RESERVE_LABEL)
             LogStr.Append(" (no")
             LogStr.Append(", name")
             LogStr.Append(", cl_no")

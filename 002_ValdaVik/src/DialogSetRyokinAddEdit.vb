@@ -43,11 +43,11 @@ Public Class DialogSetRyokinAddEdit
         Dim SelSQL As String = "SELECT r." & FormSetRyokin.ap.Com_Col.RYOSTA_ID & " AS " & PRCCLSS_ID _
             & ", r." & FormSetRyokin.ap.Com_Col.ITEM_ID & " AS " & PRCITM_ID _
             & ", r." & ITEM & ", r." & RYOSTA_DATE & ", r." & RYOFIN_DATE & ", rc." & CATEGORY_NAME _
-            & " FROM " & ad.MST_RYOKIN & " r, " & ad.MST_RYOKIN_CATEGORY & " rc" _
+            & " FROM " & ClsConst.MST_RYOKIN & " r, " & ClsConst.MST_RYOKIN_CATEGORY & " rc" _
             & " WHERE r." & FormSetRyokin.ap.Com_Col.TYPE & " = rc." & FormSetRyokin.ap.Com_Col.TYPE_ID _
             & " ORDER BY r." & FormSetRyokin.ap.Com_Col.TYPE & ", r." & FormSetRyokin.ap.Com_Col.ITEM_ID
         Try
-            Using da As New SqlClient.SqlDataAdapter(SelSQL, ad.W)
+            Using da As New SqlClient.SqlDataAdapter(SelSQL, ClsConst.CONN_STR_1)
                 da.Fill(dt_ryokin)
             End Using
         Catch ex As Exception

@@ -7,7 +7,7 @@ Private Sub DialogSpecEtcByAttending_Load(ByVal sender As System.Object, ByVal e
 
         Try
 
-            Using con As SqlClient.SqlConnection = New SqlClient.SqlConnection(W.ad.W)
+            Using con As SqlClient.SqlConnection = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
 
                 con.Open()
 
@@ -45,7 +45,7 @@ Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventA
 
             Try
 
-                Using con As SqlClient.SqlConnection = New SqlClient.SqlConnection(W.ad.W)
+                Using con As SqlClient.SqlConnection = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
 
                     con.Open()
 

@@ -39,7 +39,7 @@ Public Class DialogSpecEtcTax
         Me.tbx_tax_rate.ImeMode = Windows.Forms.ImeMode.Disable
 
         'テーブル名・列名セット
-        Dim table_name As String = W.ad.MST_SPEC_ACCNT_SETTING
+        Dim table_name As String = W.ClsConst.MST_SPEC_ACCNT_SETTING
         ' Column order: tax type, tax rate, added-tax rounding, display type, included-tax
         ' rounding, matching the five reads below.
         Dim column_name As String = CStr(W.ap.iph())
@@ -49,7 +49,7 @@ Public Class DialogSpecEtcTax
         Dim column_name5 As String = CStr(W.ap.ipl())
 
         'データ取得
-        Using ad As New SqlDataAdapter(CStr(W.ap.bcw()) + table_name, W.ad.W)
+        Using ad As New SqlDataAdapter(CStr(W.ap.bcw()) + table_name, W.ClsConst.CONN_STR_1)
             ' Fill appends to the existing table, and only row 0 is read below, so the settings
             ' table must hold at least one row or Rows(0) throws.
             ad.Fill(Me.dt)
@@ -172,11 +172,11 @@ Public Class DialogSpecEtcTax
             ' stored values.
             Dim spec_ex_round As Integer = CInt(Me.cbbx_intax_round.SelectedIndex)
 
-            Using con As New SqlConnection(W.ad.W)
+            Using con As New SqlConnection(W.ClsConst.CONN_STR_1)
                 con.Open()
                 Dim command As SqlCommand = con.CreateCommand
                 Dim sql As String
-                sql = CStr(W.ap.bgc()) + W.ad.MST_SPEC_ACCNT_SETTING + CStr(W.ap.dwy())
+                sql = CStr(W.ap.bgc()) + W.ClsConst.MST_SPEC_ACCNT_SETTING + CStr(W.ap.dwy())
                 sql += CStr(W.ap.ipb()) + CStr(If(intax_outtax, W.ap.bhs(), W.ap.bhr()))
                 sql += CStr(W.ap.ipc()) + CStr(tax_rate)
                 sql += CStr(W.ap.ipd()) + tax_type + CStr(W.ap.bcr())

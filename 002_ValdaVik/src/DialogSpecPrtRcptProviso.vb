@@ -8,7 +8,7 @@ Public Class DialogSpecPrtRcptProviso
     Private _is_list_changed As Boolean = False
 
     Private Sub DialogSpecPrtRcptProviso_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Using da_proviso As New SqlClient.SqlDataAdapter(W.ap.bcw + W.ad.MST_SPEC_ACCNT_PRT_PROVISO, W.ad.W)
+        Using da_proviso As New SqlClient.SqlDataAdapter(W.ap.bcw + W.ClsConst.MST_SPEC_ACCNT_PRT_PROVISO, W.ClsConst.CONN_STR_1)
             da_proviso.Fill(_dt_proviso)
         End Using
 
@@ -172,7 +172,7 @@ Public Class DialogSpecPrtRcptProviso
     Private Function saveListing() As Boolean
         Dim result As Boolean = False
 
-        Using cn As New SqlClient.SqlConnection(W.ad.W)
+        Using cn As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
             Dim cmd As SqlClient.SqlCommand = cn.CreateCommand
             cn.Open()
             ' Delete-all and re-insert share one transaction, so a failure rolls back and leaves
@@ -180,7 +180,7 @@ Public Class DialogSpecPrtRcptProviso
             cmd.Transaction = cn.BeginTransaction
 
             Try
-                cmd.CommandText = W.ap.cti + W.ad.MST_SPEC_ACCNT_PRT_PROVISO + W.ap.bcv
+                cmd.CommandText = W.ap.cti + W.ClsConst.MST_SPEC_ACCNT_PRT_PROVISO + W.ap.bcv
                 cmd.ExecuteNonQuery()
 
                 cmd.CommandText = createSql(cmd)
@@ -215,7 +215,7 @@ Public Class DialogSpecPrtRcptProviso
             Dim param_name As String = "@proviso" & CStr(param_no)
             param_no += 1
             cmd.Parameters.AddWithValue(param_name, proviso)
-            sql.Append(W.ap.bcn & W.ad.MST_SPEC_ACCNT_PRT_PROVISO)
+            sql.Append(W.ap.bcn & W.ClsConst.MST_SPEC_ACCNT_PRT_PROVISO)
             sql.Append(W.ap.iog)
             sql.Append(W.ap.ioh)
             sql.Append(W.ap.bcq)

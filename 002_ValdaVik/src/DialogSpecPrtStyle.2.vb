@@ -15,14 +15,14 @@ Partial Public Class DialogSpecPrtStyle
     ''' queries or conversions propagates out of Load.
     ''' </summary>
     Private Sub DialogSpecPrtStyle_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim adp As New SqlDataAdapter(String.Format(ap.bcw, ad.MST_PRT_SETTING), ad.W)
+        Dim adp As New SqlDataAdapter(String.Format(ap.bcw, ClsConst.MST_PRT_SETTING), ClsConst.CONN_STR_1)
         Try
             adp.Fill(acg)
         Finally
             ' The adapter is disposed in Finally so it is released even when Fill throws.
             If adp IsNot Nothing Then adp.Dispose()
         End Try
-        Dim adp_2 As New SqlDataAdapter(String.Format(ap.bcw, ad.MST_PRT_POS), ad.W)
+        Dim adp_2 As New SqlDataAdapter(String.Format(ap.bcw, ClsConst.MST_PRT_POS), ClsConst.CONN_STR_1)
         Try
             adp_2.Fill(ach)
         Finally

@@ -88,7 +88,7 @@ Partial Class DialogSpecPrtStyle
     End Property
     Private Shared ReadOnly Property CONNECT_STR As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
     Private Shared ReadOnly Property SQL_UPDATE As String

@@ -3,7 +3,7 @@ Public Class FormBloodExamTypical
     Private Sub FormBloodExamTypical_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' This runs on every activation, so the flag refreshes after each dialog closes; it is
         ' blank when no temporary item data exists.
-        Me.lbl_is_exist_kensa_item.Text = If(W.CommonModule.IsExistTmpData(W.ad.TMP_BLOOD_EXAM_ITEM), W.ap.fyj(), "")
+        Me.lbl_is_exist_kensa_item.Text = If(W.CommonModule.IsExistTmpData(W.ClsConst.TMP_BLOOD_EXAM_ITEM), W.ap.fyj(), "")
     End Sub
 
     Private Sub FormBloodExamTypical_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -27,10 +27,10 @@ Public Class FormBloodExamTypical
         Dim frm As New FormKensaFormat
         ' 0 is DialogResult.None, and only that result clears the format and name masters.
         If frm.ShowDialog(Me) = 0 Then
-            W.CommonModule.DeleteMstFile(W.ad.MST_BLOOD_EXAM_FORMAT)
+            W.CommonModule.DeleteMstFile(W.ClsConst.MST_BLOOD_EXAM_FORMAT)
 
             ' 項目名マスターを削除
-            W.CommonModule.DeleteMstFile(W.ad.MST_BLOOD_EXAM_NAME)
+            W.CommonModule.DeleteMstFile(W.ClsConst.MST_BLOOD_EXAM_NAME)
 
             W.CommonModule.ShowNotice(W.ap.fyi, Me)
         End If
@@ -40,8 +40,8 @@ Public Class FormBloodExamTypical
         W.CommonModule.EraseNotice()
         ' 検査項目設定
         Dim isdelete As Boolean = False
-        Dim kubun As String = W.CommonModule.GetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, "")
-        If W.CommonModule.IsExistTmpData(W.ad.TMP_BLOOD_EXAM_ITEM) Then
+        Dim kubun As String = W.CommonModule.GetRegValue_System(W.ClsConst.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, "")
+        If W.CommonModule.IsExistTmpData(W.ClsConst.TMP_BLOOD_EXAM_ITEM) Then
             ' Yes opens the item form with True and kubun, No opens it plainly, and anything else
             ' returns without opening it.
             Select Case New DialogKensaTemp(kubun).ShowDialog()
@@ -64,7 +64,7 @@ Public Class FormBloodExamTypical
             ' different notice.
             Case ValdaVik.FormKensaItems.Result.Commit
                 ' 登録
-                W.CommonModule.DeleteMstFile(W.ad.MST_BLOOD_EXAM_ITEM)
+                W.CommonModule.DeleteMstFile(W.ClsConst.MST_BLOOD_EXAM_ITEM)
                 W.CommonModule.ShowNotice(W.ap.fyg, Me)
 
             Case ValdaVik.FormKensaItems.Result.Suspend

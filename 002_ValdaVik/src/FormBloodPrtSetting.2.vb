@@ -1,11 +1,11 @@
 Partial Class FormBloodPrtSetting
 
     ''' <summary>
-    ''' 接続文字列 (W.ad.W)
+    ''' 接続文字列 (W.ClsConst.CONN_STR_1)
     ''' </summary>
     Private Shared ReadOnly Property W As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 

@@ -4,7 +4,7 @@ Partial Class FormCashDrawer
     Private NotInheritable Class DB
         Friend Shared ReadOnly Property ConnectionString() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property TBL_MASTER() As String
@@ -24,27 +24,27 @@ Partial Class FormCashDrawer
         End Property
         Friend Shared ReadOnly Property MST_ND() As String
             Get
-                Return Global.W.ad.MST_ND
+                Return Global.W.ClsConst.MST_ND
             End Get
         End Property
         Friend Shared ReadOnly Property REG_NAME_PORT_CASHDRAWER() As String
             Get
-                Return Global.W.ad.REG_NAME_PORT_CASHDRAWER
+                Return Global.W.ClsConst.REG_NAME_PORT_CASHDRAWER
             End Get
         End Property
         Friend Shared ReadOnly Property REG_NAME_PORT_CUSTDISP() As String
             Get
-                Return Global.W.ad.REG_NAME_PORT_CUSTDISP
+                Return Global.W.ClsConst.REG_NAME_PORT_CUSTDISP
             End Get
         End Property
         Friend Shared ReadOnly Property REG_NAME_PORT_ND1() As String
             Get
-                Return Global.W.ad.REG_NAME_PORT_ND1
+                Return Global.W.ClsConst.REG_NAME_PORT_ND1
             End Get
         End Property
         Friend Shared ReadOnly Property REG_NAME_PORT_ND2() As String
             Get
-                Return Global.W.ad.REG_NAME_PORT_ND2
+                Return Global.W.ClsConst.REG_NAME_PORT_ND2
             End Get
         End Property
     End Class

@@ -191,7 +191,7 @@ Partial Class FormClinicData
 
     Private Shared ReadOnly Property ConString() As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 
@@ -351,7 +351,7 @@ Partial Class FormClinicData
     ''' 既定のホーム画像を退避する (PATH_SYS の home.png を home.png.bak へ)
     ''' </summary>
     Private Sub BackUp_Home_img()
-        Dim path As String = Global.W.ad.PATH_SYS & "home.png"
+        Dim path As String = Global.W.ClsConst.PATH_SYS & "home.png"
         If System.IO.File.Exists(path) Then
             System.IO.File.Copy(path, path & ".bak", True)
         End If
@@ -362,8 +362,8 @@ Partial Class FormClinicData
     ''' </summary>
     Private Sub updateDoraemon()
         If user_home_img_blob IsNot Nothing Then
-            System.IO.Directory.CreateDirectory(Global.W.ad.PATH_SYS)
-            System.IO.File.WriteAllBytes(Global.W.ad.PATH_SYS & "home.png", user_home_img_blob)
+            System.IO.Directory.CreateDirectory(Global.W.ClsConst.PATH_SYS)
+            System.IO.File.WriteAllBytes(Global.W.ClsConst.PATH_SYS & "home.png", user_home_img_blob)
         End If
     End Sub
 

@@ -1,4 +1,4 @@
-' FormCustNumbering: the MST_GENERAL columns of the customer numbering setting, the connection W.ad.W and W.CommonModule's
+' FormCustNumbering: the MST_GENERAL columns of the customer numbering setting, the connection W.ClsConst.CONN_STR_1 and W.CommonModule's
 ' messages under the names its pieces use.
 Partial Class FormCustNumbering
 
@@ -10,12 +10,12 @@ Partial Class FormCustNumbering
     Private NotInheritable Class ModConst
         Friend Shared ReadOnly Property sqlConn() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_GENERAL() As String
             Get
-                Return Global.W.ad.MST_GENERAL
+                Return Global.W.ClsConst.MST_GENERAL
             End Get
         End Property
         Friend Shared ReadOnly Property MST_GENERAL_FIELD_CUST_NO_AUTO() As String

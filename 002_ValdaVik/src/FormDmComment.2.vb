@@ -2,7 +2,7 @@ Partial Class FormDmComment
 
     Private Shared ReadOnly Property CNCT_STR As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 

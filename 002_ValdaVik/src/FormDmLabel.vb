@@ -27,7 +27,7 @@ Public Class FormDmLabel
         pbx_tackseal10.Image = My.Resources.tackseal_10
         pbx_tackseal18.Image = My.Resources.tackseal_18
 
-        Using da As New SqlClient.SqlDataAdapter(ap.bcw + ad.MST_PRT_POS, ad.W)
+        Using da As New SqlClient.SqlDataAdapter(ap.bcw + ClsConst.MST_PRT_POS, ClsConst.CONN_STR_1)
             Dim dt = New DataTable
             da.Fill(dt)
             If dt.Rows.Count = 0 Then
@@ -89,10 +89,10 @@ Public Class FormDmLabel
             Dim valEdge = _
                 CStr(updown_18_x.Value) + ap.dys + CStr(updown_18_y.Value)
 
-            Using cnn As New SqlClient.SqlConnection(ad.W)
+            Using cnn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                 cnn.Open()
                 Dim cmd = cnn.CreateCommand
-                Dim qry = ap.bgc + ad.MST_PRT_POS + ap.dwy
+                Dim qry = ap.bgc + ClsConst.MST_PRT_POS + ap.dwy
                 qry += ap.iga + valTurple + ap.bcr
                 qry += ap.igb + valEdge + ap.bcr
                 qry += ap.bcv
@@ -203,7 +203,7 @@ Public Class FormDmLabel
         '//------ TEST DATA SESUAI PARAM
 
         Dim res = New DataTable
-        Using da As New SqlClient.SqlDataAdapter(ap.bcw + ad.MST_DM_TEST + ap.ifx, ad.W)
+        Using da As New SqlClient.SqlDataAdapter(ap.bcw + ClsConst.MST_DM_TEST + ap.ifx, ClsConst.CONN_STR_1)
             Dim dt = New DataTable
             da.Fill(dt)
 
@@ -251,7 +251,7 @@ Public Class FormDmLabel
                 QRCodePosition.Top_mm = 6
                 QRCodePosition.Bottom_mm = 0
         End Select
-        Dim FP = New FormPrint(ad.A4PORT, C1R, QRCodePosition)
+        Dim FP = New FormPrint(ClsConst.A4PORT, C1R, QRCodePosition)
         FP.ShowDialog(Me)
 
         ' Closing the preview without printing shows no notice.

@@ -452,7 +452,7 @@ Partial Public Class FormDmPostCard
 
         Dim blnResult As Boolean = False
 
-        Using sqlConnection1 As New SqlClient.SqlConnection(ad.W)
+        Using sqlConnection1 As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
             Dim sqlCmd As SqlClient.SqlCommand = sqlConnection1.CreateCommand()
 
             sqlConnection1.Open()
@@ -515,7 +515,7 @@ Partial Public Class FormDmPostCard
         End If
 
         '設定データ
-        stb.Append(ap.W(ap.bgc, ad.MST_PRT_SETTING, ap.dwy))
+        stb.Append(ap.W(ap.bgc, ClsConst.MST_PRT_SETTING, ap.dwy))
         stb.Append(ap.W(ap.iav, CStr(postPaid)))
 
         If rbtn_postpaid_org.Checked AndAlso adn IsNot Nothing Then
@@ -542,7 +542,7 @@ Partial Public Class FormDmPostCard
 
         Dim stb As New StringBuilder
 
-        stb.Append(ap.W(ap.bgc, ad.MST_PRT_POS, ap.dwy))
+        stb.Append(ap.W(ap.bgc, ClsConst.MST_PRT_POS, ap.dwy))
         ' The X and Y values are joined into the statement text as decimal strings, not as
         ' parameters.
         stb.Append(ap.iar & updown_postcode_x.Value & ap.dys & updown_postcode_y.Value & ap.bcr)

@@ -44,20 +44,20 @@ Public Class FormEkarteMedicalTerm
             ' temporary tables O and S are read.
             If Not isTempLoaded Then
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.P, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.P, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtCateMid)
                 End Using
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.x, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.x, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtMedTerm)
                 End Using
             Else
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.O, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.O, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtCateMid)
                 End Using
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.S, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.S, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtMedTerm)
                 End Using
             End If
@@ -101,7 +101,7 @@ Public Class FormEkarteMedicalTerm
         Dim ret As Boolean = False
 
         Try
-            Using cn = New SqlClient.SqlConnection(W.ad.W)
+            Using cn = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm = cn.CreateCommand
                 cm.CommandText = String.Concat(W.ap.bfw, W.ad.O, W.ap.bcv)
@@ -691,7 +691,7 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub commitEkarteMedinals()
         Try
-            Using cn = New SqlClient.SqlConnection(W.ad.W)
+            Using cn = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm = cn.CreateCommand
                 ' Every statement below runs under this one transaction. If any of them throws
@@ -796,7 +796,7 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub saveEkarteMedTermTemp()
         Try
-            Using cn = New SqlClient.SqlConnection(W.ad.W)
+            Using cn = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm = cn.CreateCommand
                 cm.CommandText = String.Concat(W.ap.dlt, W.ad.ca, W.ap.bcv)

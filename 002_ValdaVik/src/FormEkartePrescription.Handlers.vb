@@ -45,7 +45,7 @@ Partial Public Class FormEkartePrescription
     Private Function SavePsData(ByVal commit As Boolean) As Boolean
         Dim table As String = If(Me.ao_update_from_change_admin, W.ad.A, W.ad.T)
         Try
-            Using cn As New SqlClient.SqlConnection(W.ad.W)
+            Using cn As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm As SqlClient.SqlCommand = cn.CreateCommand
                 cm.Transaction = cn.BeginTransaction()

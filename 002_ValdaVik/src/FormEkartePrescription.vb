@@ -79,7 +79,7 @@ Partial Public Class FormEkartePrescription
         '該当カラムのアイコン設定
         W.CommonModule.SetC1RowGlyph(Me.c1fg_ps)
         'スタイルセット
-        Me.c1fg_ps.Styles.Add(STYLE_G1).BackColor = W.ad.colorG1
+        Me.c1fg_ps.Styles.Add(STYLE_G1).BackColor = W.ClsConst.colorG1
         Me.c1fg_ps.Styles.Add(STYLE_WHITE).BackColor = Color.White
 
         '初期データ作成
@@ -514,7 +514,7 @@ Partial Public Class FormEkartePrescription
 
 
         Try
-            Using cn1 As New SqlClient.SqlConnection(W.ad.W)
+            Using cn1 As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 '出力データの取得
                 cn1.Open()
                 Dim sql_com As SqlClient.SqlCommand
@@ -564,7 +564,7 @@ Partial Public Class FormEkartePrescription
         Dim a As Boolean = False
         Try
 
-            Using cn1 As New SqlClient.SqlConnection(W.ad.W)
+            Using cn1 As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn1.Open()
                 Dim cmd1 As SqlClient.SqlCommand = cn1.CreateCommand
                 Dim list1 As New List(Of String)

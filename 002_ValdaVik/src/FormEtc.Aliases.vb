@@ -1,4 +1,4 @@
-' FormEtc: W.CommonModule's master reload and the table W.ad.MST_DEAD_LOST under the names its pieces use.
+' FormEtc: W.CommonModule's master reload and the table W.ClsConst.MST_DEAD_LOST under the names its pieces use.
 Partial Class FormEtc
 
 
@@ -15,7 +15,7 @@ Partial Class FormEtc
         Friend NotInheritable Class ScrTxGoDgv
             Friend Shared ReadOnly Property MST_DEAD_LOST() As String
                 Get
-                    Return Global.W.ad.MST_DEAD_LOST
+                    Return Global.W.ClsConst.MST_DEAD_LOST
                 End Get
             End Property
         End Class

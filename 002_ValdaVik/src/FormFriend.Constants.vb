@@ -46,10 +46,10 @@ Partial Public Class FormFriend
     Private Const RP_FILE_FRIEND As String = "Friend.xml"
     Private Const EXP_REPORT_TITLE As String = "ReportTitle"
     Private Const RP_FONT_GOTHIC As String = "MS Gothic"
-    Private Shared ReadOnly FORMS_PATH As String = Global.W.ad.PATH_SYS
+    Private Shared ReadOnly FORMS_PATH As String = Global.W.ClsConst.PATH_SYS
 
     '接続文字列
-    Private Shared ReadOnly constr As String = Global.W.ad.W
+    Private Shared ReadOnly constr As String = Global.W.ClsConst.CONN_STR_1
 
     'メッセージ・レジストリ (レジストリの値名と帳票の見出しは値そのもの、番号のメッセージは文字列リソース W.ap)
     Private Shared ReadOnly Property REG_SETTING As String

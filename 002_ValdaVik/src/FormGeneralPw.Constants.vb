@@ -1,4 +1,4 @@
-' FormGeneralPw: the MST_PW query and the messages its pieces use, the connection W.ad.W, the key W.ad.CryptKey.
+' FormGeneralPw: the MST_PW query and the messages its pieces use, the connection W.ClsConst.CONN_STR_1, the key W.ad.CryptKey.
 Partial Class FormGeneralPw
     Friend Shared ReadOnly Property SQL_SELECT() As String
         Get
@@ -7,7 +7,7 @@ Partial Class FormGeneralPw
     End Property
     Friend Shared ReadOnly Property DB_CONN() As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
     Friend Shared ReadOnly Property UK() As String

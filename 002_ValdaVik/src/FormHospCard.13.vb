@@ -11,7 +11,7 @@ Partial Public Class FormHospCard
     Private Shared Function GetInformationification() As Image
         Dim img As Image = Nothing
         Dim dtCLINIC As New DataTable
-        Using da As New SqlClient.SqlDataAdapter(ap.zw_CLINIC() & ad.MST_CLINIC & ap.zc_CLINIC(), ad.W)
+        Using da As New SqlClient.SqlDataAdapter(ap.zw_CLINIC() & ClsConst.MST_CLINIC & ap.zc_CLINIC(), ClsConst.CONN_STR_1)
             da.Fill(dtCLINIC)
         End Using
         ' Only the first row is read, so the query must return at least one row or Rows(0) throws.

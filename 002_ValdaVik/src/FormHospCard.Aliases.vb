@@ -279,17 +279,17 @@ Partial Public Class FormHospCard
     Private NotInheritable Class AutoConfig
         Friend Shared ReadOnly Property ConnectionString As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property AdminConnectionString As String
             Get
-                Return Global.W.ad.bal
+                Return Global.W.ClsConst.CONN_STR_2
             End Get
         End Property
         Friend Shared ReadOnly Property MST_SYSTEM As String
             Get
-                Return Global.W.ad.MST_SYSTEM
+                Return Global.W.ClsConst.MST_SYSTEM
             End Get
         End Property
         ''' <summary>診察券のデザイン</summary>
@@ -303,17 +303,17 @@ Partial Public Class FormHospCard
         ''' <summary>帳票の雛形ファイルのフォルダ</summary>
         Friend Shared ReadOnly Property REPORT_DIR As String
             Get
-                Return Global.W.ad.PATH_SYS
+                Return Global.W.ClsConst.PATH_SYS
             End Get
         End Property
         Friend Shared ReadOnly Property HOSPCARD_PORT As String
             Get
-                Return Global.W.ad.HOSPCARD_PORT
+                Return Global.W.ClsConst.HOSPCARD_PORT
             End Get
         End Property
         Friend Shared ReadOnly Property HOSPCARD_LAND As String
             Get
-                Return Global.W.ad.HOSPCARD_LAND
+                Return Global.W.ClsConst.HOSPCARD_LAND
             End Get
         End Property
     End Class
@@ -322,7 +322,7 @@ Partial Public Class FormHospCard
     Private NotInheritable Class MySession
         Friend Shared ReadOnly Property ConnectionString As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         ''' <summary>診察券のデザインを保存するテーブル</summary>

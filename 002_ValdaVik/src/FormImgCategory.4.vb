@@ -279,20 +279,20 @@ Partial Public Class FormImgCategory
     ''' <returns>True:成功、False:失敗</returns>
     Private Function update_category_tables() As Boolean
         Dim result As Boolean = False
-        Using cn As New SqlConnection(Global.W.ad.W)
+        Using cn As New SqlConnection(Global.W.ClsConst.CONN_STR_1)
             Dim cmd As SqlCommand = cn.CreateCommand()
             cn.Open()
             ' All eight commands share this one transaction. Commit is reached only after every
             ' table step has run, so the master tables are never left half-written.
             cmd.Transaction = cn.BeginTransaction()
             Try
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_CATEGORY & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_CATEGORY & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_LARGE_GRP & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_LARGE_GRP & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_SMALL_GRP & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_SMALL_GRP & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_OTHER_GRP & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_OTHER_GRP & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
 
                 cmd.CommandText = get_category_sql()
@@ -338,7 +338,7 @@ Partial Public Class FormImgCategory
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hhm())))
             ' Each row appends its whole statement. All rows then run in one CommandText with a
             ' single ExecuteNonQuery.
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_CATEGORY)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_CATEGORY)
             sb.Append(CStr(Global.W.ap.hho()))
             sb.Append(CStr(Global.W.ap.hhp()))
             sb.Append(CStr(Global.W.ap.hhq()))
@@ -361,7 +361,7 @@ Partial Public Class FormImgCategory
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hhg())))
             Dim _category_id As Integer = CInt(_dr(CStr(Global.W.ap.hhh())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hhf())))
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_LARGE_GRP)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_LARGE_GRP)
             sb.Append(CStr(Global.W.ap.hhi()))
             sb.Append(CStr(Global.W.ap.hhj()))
             sb.Append(CStr(Global.W.ap.hhk()))
@@ -384,7 +384,7 @@ Partial Public Class FormImgCategory
             Dim _large_id As Integer = CInt(_dr(CStr(Global.W.ap.hgz())))
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hha())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hgy())))
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_SMALL_GRP)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_SMALL_GRP)
             sb.Append(CStr(Global.W.ap.hhb()))
             sb.Append(CStr(Global.W.ap.hhc()))
             sb.Append(CStr(Global.W.ap.hhd()))
@@ -409,7 +409,7 @@ Partial Public Class FormImgCategory
             ' back the whole save.
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hgt())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hgq())))
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_OTHER_GRP)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_OTHER_GRP)
             sb.Append(CStr(Global.W.ap.hgu()))
             sb.Append(CStr(Global.W.ap.hgv()))
             sb.Append(CStr(Global.W.ap.hgw()))

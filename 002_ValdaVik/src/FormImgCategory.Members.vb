@@ -261,7 +261,7 @@ Partial Class FormImgCategory
 
     Private Shared ReadOnly Property gcd_adp_con() As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 

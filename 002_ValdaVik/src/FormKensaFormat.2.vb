@@ -2,7 +2,7 @@ Partial Class FormKensaFormat
 
     Private Shared ReadOnly Property DB_CONNECTION_STRING As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 

@@ -76,7 +76,7 @@ Partial Public Class FormKensaItems
                 Return
             End Try
         End Using
-        Global.W.CommonModule.SetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, Now.ToString())
+        Global.W.CommonModule.SetRegValue_System(W.ClsConst.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, Now.ToString())
         Me.form_result = Result.Suspend
         ' Suspend の値 (1) で閉じる: ShowDialog がそれを Result として返す
         Me.DialogResult = CType(Result.Suspend, System.Windows.Forms.DialogResult)

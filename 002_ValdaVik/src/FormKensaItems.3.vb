@@ -230,12 +230,12 @@ Partial Public Class FormKensaItems
     ''' and skips the reset.
     ''' </summary>
     Private Sub Wd()
-        Dim conn As New SqlConnection(W.ad.W)
+        Dim conn As New SqlConnection(W.ClsConst.CONN_STR_1)
         Using conn
             Dim comm As SqlCommand = conn.CreateCommand()
             conn.Open()
             Try
-                comm.CommandText = String.Format(W.ap.cti, W.ad.TMP_BLOOD_EXAM_ITEM)
+                comm.CommandText = String.Format(W.ap.cti, W.ClsConst.TMP_BLOOD_EXAM_ITEM)
                 comm.ExecuteNonQuery()
             Catch ex As Exception
                 W.CommonModule.EventChangedData(ex.Message)
@@ -243,7 +243,7 @@ Partial Public Class FormKensaItems
                 conn.Close()
             End Try
         End Using
-        W.CommonModule.SetRegValue_System(W.ad.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, "")
+        W.CommonModule.SetRegValue_System(W.ClsConst.REG_NAME_BLOOD_EXAM_TEMP_UPDATE, "")
     End Sub
 #End Region
 #End Region

@@ -180,22 +180,22 @@ Partial Public Class FormKensaItems
         End Function
         Friend Shared ReadOnly Property CONNECTION_STRING As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property TMP_BLOOD_EXAM_ITEM As String
             Get
-                Return Global.W.ad.TMP_BLOOD_EXAM_ITEM
+                Return Global.W.ClsConst.TMP_BLOOD_EXAM_ITEM
             End Get
         End Property
         Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
             Get
-                Return Global.W.ad.MST_BLOOD_EXAM_ITEM
+                Return Global.W.ClsConst.MST_BLOOD_EXAM_ITEM
             End Get
         End Property
         Friend Shared ReadOnly Property MST_BLOOD_EXAM_USER As String
             Get
-                Return Global.W.ad.MST_BLOOD_EXAM_USER
+                Return Global.W.ClsConst.MST_BLOOD_EXAM_USER
             End Get
         End Property
         Friend Shared ReadOnly Property [IsNot] As String

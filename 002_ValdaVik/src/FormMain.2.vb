@@ -19,22 +19,22 @@ Partial Public Class FormMain
             KeyName = W.ap.eds()
             DictName = W.ap.edt()
 
-            _cmd.CommandText = W.ap.bfw() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.eda() & Dict & W.ap.dmc()
+            _cmd.CommandText = W.ap.bfw() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.eda() & Dict & W.ap.dmc()
             ' When Dict already exists, KeyName is rewritten only if the second count is also
             ' above zero. Otherwise a new numbered row is inserted.
             If CInt(_cmd.ExecuteScalar()) > 0 Then
-                _cmd.CommandText = W.ap.bfw() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.eda() & Dict & W.ap.edu()
+                _cmd.CommandText = W.ap.bfw() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.eda() & Dict & W.ap.edu()
 
                 If CInt(_cmd.ExecuteScalar()) > 0 Then
-                    _cmd.CommandText = W.ap.bgc() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.edv() & KeyName & W.ap.edw() & Dict & W.ap.dmc()
+                    _cmd.CommandText = W.ap.bgc() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.edv() & KeyName & W.ap.edw() & Dict & W.ap.dmc()
                     _cmd.ExecuteNonQuery()
                 End If
             Else
-                _cmd.CommandText = W.ap.edc() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.edd()
+                _cmd.CommandText = W.ap.edc() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.edd()
                 ' The new line number is one past the scalar, the same way InsertBloodItem numbers
                 ' its rows.
                 Ln_Num = CInt(_cmd.ExecuteScalar()) + 1
-                _cmd.CommandText = W.ap.bcn() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.ede() & Dict & W.ap.dch() & KeyCode & W.ap.dch() & _
+                _cmd.CommandText = W.ap.bcn() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.ede() & Dict & W.ap.dch() & KeyCode & W.ap.dch() & _
                        KeyName & W.ap.dch() & DictName & W.ap.edf() & Ln_Num & W.ap.bct()
                 _cmd.ExecuteNonQuery()
             End If
@@ -90,13 +90,13 @@ Partial Public Class FormMain
         Dim blnRet As Boolean = False
         Try
             Dim Ln_Num As Integer
-            _cmd.CommandText = W.ap.bfw() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.eda() & Dict & W.ap.edb() & KeyName & W.ap.dmc()
+            _cmd.CommandText = W.ap.bfw() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.eda() & Dict & W.ap.edb() & KeyName & W.ap.dmc()
             ' A row is added only when no row matches both Dict and KeyName, so repeated runs do
             ' not add duplicates. The function returns True only when it inserted a row.
             If CInt(_cmd.ExecuteScalar()) = 0 Then
-                _cmd.CommandText = W.ap.edc() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.edd()
+                _cmd.CommandText = W.ap.edc() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.edd()
                 Ln_Num = CInt(_cmd.ExecuteScalar()) + 1
-                _cmd.CommandText = W.ap.bcn() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.ede() & Dict & W.ap.dch() & KeyCode & W.ap.dch() & _
+                _cmd.CommandText = W.ap.bcn() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.ede() & Dict & W.ap.dch() & KeyCode & W.ap.dch() & _
                        KeyName & W.ap.dch() & DictName & W.ap.edf() & Ln_Num & W.ap.bct()
                 _cmd.ExecuteNonQuery()
                 blnRet = True
@@ -197,15 +197,15 @@ Partial Public Class FormMain
             _cmd.ExecuteNonQuery()
 
             Dim ndId As String = W.ap.eby()
-            _cmd.CommandText = W.ap.dlv() & W.ad.MST_ND & W.ap.dlw() & ndId & W.ap.dlx()
+            _cmd.CommandText = W.ap.dlv() & W.ClsConst.MST_ND & W.ap.dlw() & ndId & W.ap.dlx()
             ' A null or non-numeric result skips every update in this block, including the
             ' registry-based one.
             If IsNumeric(_cmd.ExecuteScalar()) Then
-                _cmd.CommandText = W.ap.dly() & W.ad.MST_ND & W.ap.dlz() & ndId & W.ap.ebz()
+                _cmd.CommandText = W.ap.dly() & W.ClsConst.MST_ND & W.ap.dlz() & ndId & W.ap.ebz()
                 _cmd.ExecuteNonQuery()
 
                 ndId = W.ap.eca()
-                _cmd.CommandText = W.ap.dly() & W.ad.MST_ND & W.ap.dlz() & ndId & W.ap.ecb()
+                _cmd.CommandText = W.ap.dly() & W.ClsConst.MST_ND & W.ap.dlz() & ndId & W.ap.ecb()
                 _cmd.ExecuteNonQuery()
 
                 Dim server As String = W.CommonModule.GetRegValue(W.ap.ecc(), W.ap.ecd(), W.ap.ece())
@@ -218,7 +218,7 @@ Partial Public Class FormMain
                         server = W.ap.ece()
                 End Select
 
-                _cmd.CommandText = W.ap.bgc() & W.ad.MST_ND & W.ap.ecl() & server & W.ap.bcv()
+                _cmd.CommandText = W.ap.bgc() & W.ClsConst.MST_ND & W.ap.ecl() & server & W.ap.bcv()
                 _cmd.ExecuteNonQuery()
             End If
 
@@ -470,11 +470,11 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' Only the first row of each query is checked. These updates use their own connections from
-    ''' W.ad.W, not the command the Add methods share.
+    ''' W.ClsConst.CONN_STR_1, not the command the Add methods share.
     ''' </summary>
     Private Sub UpdateBloodExamItem()
         Dim dt As New DataTable
-        Dim daItem As New SqlDataAdapter(W.ap.bcw() & W.ad.MST_BLOOD_EXAM_ITEM & W.ap.dzb(), W.ad.W)
+        Dim daItem As New SqlDataAdapter(W.ap.bcw() & W.ClsConst.MST_BLOOD_EXAM_ITEM & W.ap.dzb(), W.ClsConst.CONN_STR_1)
         ' Fill opens and closes the connection itself. It has no Try block, so a failed read
         ' reaches the caller.
         daItem.Fill(dt)
@@ -486,10 +486,10 @@ Partial Public Class FormMain
             ' unchanged and does not stop the checks after it.
             If strValue1 = W.ap.dzc() Then
                 Try
-                    Using cn As New SqlConnection(W.ad.W)
+                    Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                         cn.Open()
                         Try
-                            Dim sql As String = W.ap.bgc() & W.ad.MST_BLOOD_EXAM_ITEM & W.ap.dzd()
+                            Dim sql As String = W.ap.bgc() & W.ClsConst.MST_BLOOD_EXAM_ITEM & W.ap.dzd()
                             Dim cmd As New SqlCommand(sql, cn)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
@@ -502,10 +502,10 @@ Partial Public Class FormMain
             End If
             If strValue2 = W.ap.dze() Then
                 Try
-                    Using cn As New SqlConnection(W.ad.W)
+                    Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                         cn.Open()
                         Try
-                            Dim sql As String = W.ap.bgc() & W.ad.MST_BLOOD_EXAM_ITEM & W.ap.dzf()
+                            Dim sql As String = W.ap.bgc() & W.ClsConst.MST_BLOOD_EXAM_ITEM & W.ap.dzf()
                             Dim cmd As New SqlCommand(sql, cn)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
@@ -519,7 +519,7 @@ Partial Public Class FormMain
         End If
 
         dt = New DataTable
-        Dim daMaster As New SqlDataAdapter(W.ap.bcw() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.dzg(), W.ad.W)
+        Dim daMaster As New SqlDataAdapter(W.ap.bcw() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.dzg(), W.ClsConst.CONN_STR_1)
         daMaster.Fill(dt)
         If dt.Rows.Count > 0 Then
             Dim drMaster As DataRow = dt.Rows(0)
@@ -528,10 +528,10 @@ Partial Public Class FormMain
             ' The same dzc() value triggers this update as triggers the first update above.
             If strMasterValue1 = W.ap.dzc() Then
                 Try
-                    Using cn As New SqlConnection(W.ad.W)
+                    Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                         cn.Open()
                         Try
-                            Dim sql As String = W.ap.bgc() & W.ad.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.dzj()
+                            Dim sql As String = W.ap.bgc() & W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & W.ap.dzj()
                             Dim cmd As New SqlCommand(sql, cn)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception

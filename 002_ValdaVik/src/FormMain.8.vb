@@ -24,7 +24,7 @@ Partial Public Class FormMain
         lbl_ver.Text = lbl_ver.Text & My.Application.Info.Version.ToString
 
         ' 検査項目テンポラリデータが残っている場合はメッセージを表示する.
-        If (Global.W.CommonModule.IsExistTmpData(Global.W.ad.TMP_BLOOD_EXAM_ITEM)) Then
+        If (Global.W.CommonModule.IsExistTmpData(Global.W.ClsConst.TMP_BLOOD_EXAM_ITEM)) Then
             lbl_is_exist_kensa.Text = Global.W.ap.fyj()
         Else
             lbl_is_exist_kensa.Text = ""
@@ -95,7 +95,7 @@ Partial Public Class FormMain
                     ByVal ExamID As String, ByVal isSend As String)
 
         ' The same update as the second and third fixes in UpdateMstBloodExamItem.
-        cm.CommandText = Global.W.ap.bgc() & Global.W.ad.MST_BLOOD_EXAM_ITEM_MASTER & Global.W.ap.een() & _
+        cm.CommandText = Global.W.ap.bgc() & Global.W.ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & Global.W.ap.een() & _
                          "@seq" & Global.W.ap.eeh() & _
                          "@exam" & Global.W.ap.eei() & _
                          "@send" & Global.W.ap.edw() & _

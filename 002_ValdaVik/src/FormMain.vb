@@ -27,7 +27,7 @@ Partial Public Class FormMain
     Private Sub OnActivated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         ' 料金テンポラリデータが残っている場合はメッセージを表示する.
-        If (Global.W.CommonModule.IsExistTmpData(ad.TMP_RYOKIN)) Then
+        If (Global.W.CommonModule.IsExistTmpData(ClsConst.TMP_RYOKIN)) Then
             lbl_is_exist_ryokin.Text = ap.ejg
         Else
             lbl_is_exist_ryokin.Text = ""
@@ -47,7 +47,7 @@ Partial Public Class FormMain
         ' and MouseMove build the same rectangle, so keep all three in step if the image or the
         ' offset changes.
         Dim rectf As RectangleF = New RectangleF(New PointF(7, 8), New SizeF(img.Width * APPSIZE, img.Height * APPSIZE))
-        Global.W.CommonModule.drawimggradbtn(btn_home, img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
+        Global.W.CommonModule.drawimggradbtn(btn_home, img, rectf, ClsConst.colorsHomeBtnNormal, ClsConst.colorsHomeBtnOnMouse)
         Me.gbx_Ekarte.Enabled = True
         ' Initial focus goes to btn_dummy rather than to one of the menu buttons.
         btn_dummy.Focus()
@@ -68,7 +68,7 @@ Partial Public Class FormMain
 
         Dim img As Bitmap = My.Resources.Resources.img_home
         Dim rectf As RectangleF = New RectangleF(New PointF(7, 8), New SizeF(img.Width * APPSIZE, img.Height * APPSIZE))
-        Global.W.CommonModule.drawimggradbtn(CType(sender, Button), img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
+        Global.W.CommonModule.drawimggradbtn(CType(sender, Button), img, rectf, ClsConst.colorsHomeBtnNormal, ClsConst.colorsHomeBtnOnMouse)
 
     End Sub
     Private Sub btn_home_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btn_home.MouseMove
@@ -76,7 +76,7 @@ Partial Public Class FormMain
         Dim img As Bitmap = My.Resources.Resources.img_home
         ' Point converts implicitly to PointF, so this rectangle matches the one in OnShown.
         Dim rectf As RectangleF = New RectangleF(New Point(7, 8), New SizeF(img.Width * APPSIZE, img.Height * APPSIZE))
-        Global.W.CommonModule.drawimggradbtn(CType(sender, Button), img, rectf, ad.colorsHomeBtnNormal, ad.colorsHomeBtnOnMouse)
+        Global.W.CommonModule.drawimggradbtn(CType(sender, Button), img, rectf, ClsConst.colorsHomeBtnNormal, ClsConst.colorsHomeBtnOnMouse)
 
     End Sub
 
@@ -91,7 +91,7 @@ Partial Public Class FormMain
         ' everything as it was.
         If (New FormClinicData).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' 医療機関マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ad.MST_CLINIC)
+            Global.W.CommonModule.ati(ClsConst.MST_CLINIC)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eiy, Me)
@@ -104,7 +104,7 @@ Partial Public Class FormMain
     Private Sub btn_Master2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clinic_vet_staff.Click
         If (New FormVetStaff).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' 獣医師マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ad.MST_STAFF)
+            Global.W.CommonModule.ati(ClsConst.MST_STAFF)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eix, Me)
@@ -135,11 +135,11 @@ Partial Public Class FormMain
     Private Sub btn_Pet1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pet_kind.Click
         If (New FormPetKind).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '動物マスタ更新による更新削除
-            Global.W.CommonModule.ati(ad.MST_PET_KIND)
-            Global.W.CommonModule.ati(ad.MST_PET_BREED)
-            Global.W.CommonModule.ati(ad.MST_PET_HAIR_COLOR)
-            Global.W.CommonModule.ati(ad.MST_PET_CHARACTER)
-            Global.W.CommonModule.ati(ad.MST_PET_BUILD)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_KIND)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_BREED)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_HAIR_COLOR)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_CHARACTER)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_BUILD)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eiv, Me)
@@ -152,9 +152,9 @@ Partial Public Class FormMain
     Private Sub btn_Pet2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pet_etc.Click
         If (New FormPetCommon).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '食種、飼料、好物
-            Global.W.CommonModule.ati(ad.MST_PET_DIETARY)
-            Global.W.CommonModule.ati(ad.MST_PET_FEEDLOT)
-            Global.W.CommonModule.ati(ad.MST_PET_LIKEFOOD)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_DIETARY)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_FEEDLOT)
+            Global.W.CommonModule.ati(ClsConst.MST_PET_LIKEFOOD)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eiu, Me)
@@ -242,8 +242,8 @@ Partial Public Class FormMain
         Dim IsUpdateStart As Boolean = False
         ' This value is read even when no temp data exists, but it is passed on only when the fee
         ' screen resumes from temp data.
-        Dim b_pas As String = Global.W.CommonModule.GetRegValue_System(ad.REG_NAME_RYOKIN_TEMP_UPDATE, "")
-        If (Global.W.CommonModule.IsExistTmpData(ad.TMP_RYOKIN)) Then
+        Dim b_pas As String = Global.W.CommonModule.GetRegValue_System(ClsConst.REG_NAME_RYOKIN_TEMP_UPDATE, "")
+        If (Global.W.CommonModule.IsExistTmpData(ClsConst.TMP_RYOKIN)) Then
             ' Yes resumes from the temp data and No opens a fresh fee screen. Any other result,
             ' such as closing the dialog, cancels without opening the fee screen.
             Select Case New DialogRyokinTemp(b_pas).ShowDialog
@@ -337,9 +337,9 @@ Partial Public Class FormMain
     Private Sub btn_KenshaKekka2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_blood_eval.Click
         If (New FormBloodEval).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '血液検査評価マスタの更新に伴う削除処理
-            Global.W.CommonModule.ati(ad.MST_BLOOD_EXAM_EVAL)
+            Global.W.CommonModule.ati(ClsConst.MST_BLOOD_EXAM_EVAL)
             '血液検査所見マスタの更新に伴う削除処理
-            Global.W.CommonModule.ati(ad.MST_BLOOD_EXAM_FINDING)
+            Global.W.CommonModule.ati(ClsConst.MST_BLOOD_EXAM_FINDING)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eio, Me)
@@ -354,7 +354,7 @@ Partial Public Class FormMain
     Private Sub btn_KenshaKekka3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_blood_prtsetting.Click
         If (New FormBloodPrtSetting).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ad.MST_PRT_SETTING)
+            Global.W.CommonModule.ati(ClsConst.MST_PRT_SETTING)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.ein, Me)
@@ -379,7 +379,7 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_label.Click
         If (New FormDmLabel).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '機能別の印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ad.MST_PRT_POS)
+            Global.W.CommonModule.ati(ClsConst.MST_PRT_POS)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eil, Me)
@@ -392,9 +392,9 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_postcard.Click
         If (New FormDmPostCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ad.MST_PRT_SETTING)
+            Global.W.CommonModule.ati(ClsConst.MST_PRT_SETTING)
             '機能別の印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ad.MST_PRT_POS)
+            Global.W.CommonModule.ati(ClsConst.MST_PRT_POS)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eik, Me)
@@ -600,10 +600,10 @@ Partial Public Class FormMain
         Try
             ' 登録基本データパック 取得
             Dim regdata As String = ""
-            Using cn As New SqlClient.SqlConnection(ad.bal)
+            Using cn As New SqlClient.SqlConnection(ClsConst.CONN_STR_2)
                 cn.Open()
                 Dim cm As SqlClient.SqlCommand = cn.CreateCommand
-                cm.CommandText = ap.ehh & ad.MST_SYSTEM & ap.bcv
+                cm.CommandText = ap.ehh & ClsConst.MST_SYSTEM & ap.bcv
                 regdata = CStr(cm.ExecuteScalar())
             End Using
             ' When no row matches, ExecuteScalar returns Nothing and CStr keeps it Nothing. VB's =
@@ -656,9 +656,9 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub TableMaintenance()
 
-        ' Only the Basic, reserve label, x, S and u steps use this connection on ad.bal. The
-        ' filaria and blood exam steps open their own connections on ad.W.
-        Using cn_main As New SqlClient.SqlConnection(ad.bal)
+        ' Only the Basic, reserve label, x, S and u steps use this connection on ClsConst.CONN_STR_2. The
+        ' filaria and blood exam steps open their own connections on ClsConst.CONN_STR_1.
+        Using cn_main As New SqlClient.SqlConnection(ClsConst.CONN_STR_2)
 
             Try
 
@@ -720,12 +720,12 @@ Partial Public Class FormMain
     Private Sub TableMainte_MST_RESERVE_LABEL(ByVal cm As SqlClient.SqlCommand)
 
         Try
-            cm.CommandText = ap.bfw & ad.MST_RESERVE_LABEL & ap.efs
+            cm.CommandText = ap.bfw & ClsConst.MST_RESERVE_LABEL & ap.efs
             ' Defaults are inserted only when the count is zero, so a table holding any row is
             ' left untouched. The comparison is late bound because ExecuteScalar returns Object.
             If (cm.ExecuteScalar() = 0) Then
                 Dim sql_insert As New StringBuilder
-                sql_insert.Append(ap.bcn & ad.MST_RESERVE_LABEL)
+                sql_insert.Append(ap.bcn & ClsConst.MST_RESERVE_LABEL)
                 sql_insert.Append(ap.eft)
                 sql_insert.Append(ap.efu)
                 sql_insert.Append(ap.efv)
@@ -754,10 +754,10 @@ Partial Public Class FormMain
     Private Sub TableMainte_PVNT_FILARIA()
 
         Try
-            Dim sqltext As String = ap.bcw & ad.MST_PVNT_FILARIA & ap.efp
+            Dim sqltext As String = ap.bcw & ClsConst.MST_PVNT_FILARIA & ap.efp
 
             Dim dt_By_PvntFilariaRegDT As DataTable = New DataTable
-            Using da_By_PvntFilariaRegDA As New SqlClient.SqlDataAdapter(sqltext, ad.W)
+            Using da_By_PvntFilariaRegDA As New SqlClient.SqlDataAdapter(sqltext, ClsConst.CONN_STR_1)
                 da_By_PvntFilariaRegDA.Fill(dt_By_PvntFilariaRegDT)
             End Using
             ' An empty result sends nothing. Otherwise one statement per row is sent as a single
@@ -768,12 +768,12 @@ Partial Public Class FormMain
                     ' CInt forces the key to integer text before it is placed in the SQL. For rows
                     ' with keys 3 and 7, two lines are produced, each ending in ap.bcv. A null or
                     ' non-numeric key throws, which ends TableMaintenance.
-                    sbSQLBy_PvntFilaria.AppendLine(ap.bgc & ad.MST_PVNT_FILARIA & ap.efq & _
+                    sbSQLBy_PvntFilaria.AppendLine(ap.bgc & ClsConst.MST_PVNT_FILARIA & ap.efq & _
                                                    CStr(CInt(row.Item(ap.efr))) & _
                                                    ap.bcv)
                 Next
 
-                Using conn As New SqlClient.SqlConnection(ad.W)
+                Using conn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                     conn.Open()
                     Dim cm As SqlClient.SqlCommand = conn.CreateCommand
                     cm.CommandText = sbSQLBy_PvntFilaria.ToString
@@ -793,8 +793,8 @@ Partial Public Class FormMain
 
         Try
             Dim dt_By_NewRegBloodInspectionItemName As New DataTable
-            Dim sqlstr As String = ap.efi & ad.MST_BLOOD_EXAM_NAME & ap.efj & ad.MST_BLOOD_EXAM_FORMAT & ap.efk
-            Using da_By_NewRegBloodInspectionItemName As New SqlClient.SqlDataAdapter(sqlstr, ad.W)
+            Dim sqlstr As String = ap.efi & ClsConst.MST_BLOOD_EXAM_NAME & ap.efj & ClsConst.MST_BLOOD_EXAM_FORMAT & ap.efk
+            Using da_By_NewRegBloodInspectionItemName As New SqlClient.SqlDataAdapter(sqlstr, ClsConst.CONN_STR_1)
                 da_By_NewRegBloodInspectionItemName.Fill(dt_By_NewRegBloodInspectionItemName)
             End Using
 
@@ -813,14 +813,14 @@ Partial Public Class FormMain
                     ' One statement per ID goes into a single batch. An ID of 5 gives ap.efn, the
                     ' table, ap.efo, "5", ap.bcv.
                     sbByDiagExamNameIDs.AppendLine(ap.efn & _
-                                                   ad.MST_BLOOD_EXAM_NAME & _
+                                                   ClsConst.MST_BLOOD_EXAM_NAME & _
                                                    ap.efo & _
                                                    CStr(dt_By_DiagExamNameIDs.Item(i)) & _
                                                    ap.bcv)
 
                 Next
 
-                Using conn As New SqlClient.SqlConnection(ad.W)
+                Using conn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                     conn.Open()
                     Dim cm As SqlClient.SqlCommand = conn.CreateCommand
                     cm.CommandText = sbByDiagExamNameIDs.ToString()
@@ -841,7 +841,7 @@ Partial Public Class FormMain
             ' The three steps share one connection and command, and run in this order. An
             ' exception in UpdateMstBloodExamItem skips y and P, and the error is swallowed with
             ' no message.
-            Using conn As New SqlClient.SqlConnection(ad.W)
+            Using conn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                 conn.Open()
                 Dim cm As SqlClient.SqlCommand = conn.CreateCommand
 
@@ -867,7 +867,7 @@ Partial Public Class FormMain
 
             ' Each of the first three fixes runs only when its count query finds matching rows, so
             ' a second start does no update once the rows are fixed.
-            cm.CommandText = ap.bfw & ad.MST_BLOOD_EXAM_ITEM_MASTER & ap.eea
+            cm.CommandText = ap.bfw & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & ap.eea
             If CInt(cm.ExecuteScalar()) > 0 Then
                 DiagnosisExamNameID = ap.eeb
                 PrintSeqNo = ap.eec
@@ -876,7 +876,7 @@ Partial Public Class FormMain
 
                 ' This statement places DiagnosisExamNameID first, while the next two use ap.een
                 ' with it last after ap.edw. The concatenation order must match each fragment set.
-                cm.CommandText = ap.bgc & ad.MST_BLOOD_EXAM_ITEM_MASTER & ap.eef & _
+                cm.CommandText = ap.bgc & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & ap.eef & _
                                  DiagnosisExamNameID & ap.eeg & _
                                  PrintSeqNo & ap.eeh & _
                                  ExamID & ap.eei & _
@@ -886,7 +886,7 @@ Partial Public Class FormMain
 
             End If
 
-            cm.CommandText = ap.bfw & ad.MST_BLOOD_EXAM_ITEM_MASTER & ap.eek
+            cm.CommandText = ap.bfw & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & ap.eek
             If CInt(cm.ExecuteScalar()) > 0 Then
 
                 DiagnosisExamNameID = ap.eel
@@ -894,7 +894,7 @@ Partial Public Class FormMain
                 ExamID = ap.eem
                 isSend = ap.eee
 
-                cm.CommandText = ap.bgc & ad.MST_BLOOD_EXAM_ITEM_MASTER & ap.een & _
+                cm.CommandText = ap.bgc & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & ap.een & _
                                  PrintSeqNo & ap.eeh & _
                                  ExamID & ap.eei & _
                                  isSend & ap.edw & _
@@ -904,7 +904,7 @@ Partial Public Class FormMain
 
             End If
 
-            cm.CommandText = ap.bfw & ad.MST_BLOOD_EXAM_ITEM_MASTER & ap.eeo
+            cm.CommandText = ap.bfw & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & ap.eeo
             If CInt(cm.ExecuteScalar()) > 0 Then
 
                 DiagnosisExamNameID = ap.eep
@@ -912,7 +912,7 @@ Partial Public Class FormMain
                 ExamID = ap.eem
                 isSend = ap.eee
 
-                cm.CommandText = ap.bgc & ad.MST_BLOOD_EXAM_ITEM_MASTER & ap.een & _
+                cm.CommandText = ap.bgc & ClsConst.MST_BLOOD_EXAM_ITEM_MASTER & ap.een & _
                                  PrintSeqNo & ap.eeh & _
                                  ExamID & ap.eei & _
                                  isSend & ap.edw & _

@@ -12,7 +12,7 @@ Public Class FormMoviePath
     '   フォームロード
     '--------------------------------------------------------------------------------
     Private Sub FormMoviePath_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Using adp As New SqlClient.SqlDataAdapter("SELECT * FROM " & ad.MST_MOVIE, ad.W)
+        Using adp As New SqlClient.SqlDataAdapter("SELECT * FROM " & ClsConst.MST_MOVIE, ClsConst.CONN_STR_1)
             Dim dt As New DataTable
             ' Rows(0) assumes the settings table holds at least one row; an empty table throws
             ' here.
@@ -57,11 +57,11 @@ Public Class FormMoviePath
                 End Try
             End If
 
-            Using con As New SqlClient.SqlConnection(ad.W)
+            Using con As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                 Dim cmd As SqlClient.SqlCommand = con.CreateCommand()
                 con.Open()
                 cmd.Transaction = con.BeginTransaction()
-                Dim sqlstr As String = ap.UPDATE_COMMAND & ad.MST_MOVIE & ap.SET_C & ap.MOVIE_PATH & ap.ISEQUAL & "@movie_path"
+                Dim sqlstr As String = ap.UPDATE_COMMAND & ClsConst.MST_MOVIE & ap.SET_C & ap.MOVIE_PATH & ap.ISEQUAL & "@movie_path"
                 Try
                     cmd.CommandText = sqlstr
                     ' The path is bound as a parameter rather than concatenated into the SQL.

@@ -65,10 +65,10 @@ Partial Public Class FormNumberDisplay
         Dim portNumStr As String = ""
         Try
             '画面表示
-            Using con As New SqlConnection(W.ad.W)
+            Using con As New SqlConnection(W.ClsConst.CONN_STR_1)
                 con.Open()
                 Dim cmd As SqlCommand = con.CreateCommand()
-                cmd.CommandText = ap.gzl() & W.ad.MST_ND & ap.bcv()
+                cmd.CommandText = ap.gzl() & W.ClsConst.MST_ND & ap.bcv()
                 Using dt1 As New DataTable
                     dt1.Load(cmd.ExecuteReader())
                     ' Only the first row is read. With no row the defaults above stay: 30, 7
@@ -175,14 +175,14 @@ Partial Public Class FormNumberDisplay
             End If
 
             Dim sbi As New StringBuilder
-            sbi.AppendLine(ap.bgc() & W.ad.MST_ND)
+            sbi.AppendLine(ap.bgc() & W.ClsConst.MST_ND)
             sbi.AppendLine(ap.gzg() & If(useNumDispLightbox, ap.bhs, ap.bhr))
             sbi.AppendLine(ap.gzh() & CStr(dispTime))
             sbi.AppendLine(ap.gzi() & historyNum)
             sbi.AppendLine(ap.gzj() & If(useUdp, ap.bhs, ap.bhr))
             sbi.AppendLine(ap.gzk() & CStr(portNum) & ap.bcr())
             sbi.Append(ap.bcv())
-            Using con As New SqlConnection(W.ad.W)
+            Using con As New SqlConnection(W.ClsConst.CONN_STR_1)
                 con.Open()
                 Dim cmd As SqlCommand = con.CreateCommand()
                 cmd.CommandText = sbi.ToString

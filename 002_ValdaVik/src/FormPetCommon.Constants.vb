@@ -1,4 +1,4 @@
-' FormPetCommon: the SQL pieces, column names and messages of the three pet masters, the connection W.ad.W.
+' FormPetCommon: the SQL pieces, column names and messages of the three pet masters, the connection W.ClsConst.CONN_STR_1.
 Partial Class FormPetCommon
 
     Private NotInheritable Class Common
@@ -274,22 +274,22 @@ Partial Class FormPetCommon
         End Property
         Friend Shared ReadOnly Property ConnectionString() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PET_DIETARY() As String
             Get
-                Return Global.W.ad.MST_PET_DIETARY
+                Return Global.W.ClsConst.MST_PET_DIETARY
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PET_FEEDLOT() As String
             Get
-                Return Global.W.ad.MST_PET_FEEDLOT
+                Return Global.W.ClsConst.MST_PET_FEEDLOT
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PET_LIKEFOOD() As String
             Get
-                Return Global.W.ad.MST_PET_LIKEFOOD
+                Return Global.W.ClsConst.MST_PET_LIKEFOOD
             End Get
         End Property
     End Class

@@ -75,7 +75,7 @@ Partial Public Class FormPetKind
         ' The four lists are replaced wholesale: every old row is deleted, then the current table
         ' contents are inserted, all in one transaction.
         _updateDb = False
-        Using cn As New SqlClient.SqlConnection(W.ad.W)
+        Using cn As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
             Dim cm As SqlCommand = cn.CreateCommand
             cn.Open()
             cm.Transaction = cn.BeginTransaction
@@ -83,16 +83,16 @@ Partial Public Class FormPetKind
             ' new ones.
             Try
                 '品種削除
-                cm.CommandText = W.ap.efn & W.ad.MST_PET_BREED & W.ap.bcv
+                cm.CommandText = W.ap.efn & W.ClsConst.MST_PET_BREED & W.ap.bcv
                 cm.ExecuteNonQuery()
                 '毛色削除
-                cm.CommandText = W.ap.efn & W.ad.MST_PET_HAIR_COLOR & W.ap.bcv
+                cm.CommandText = W.ap.efn & W.ClsConst.MST_PET_HAIR_COLOR & W.ap.bcv
                 cm.ExecuteNonQuery()
                 '性格削除
-                cm.CommandText = W.ap.efn & W.ad.MST_PET_CHARACTER & W.ap.bcv
+                cm.CommandText = W.ap.efn & W.ClsConst.MST_PET_CHARACTER & W.ap.bcv
                 cm.ExecuteNonQuery()
                 '体型削除
-                cm.CommandText = W.ap.efn & W.ad.MST_PET_BUILD & W.ap.bcv
+                cm.CommandText = W.ap.efn & W.ClsConst.MST_PET_BUILD & W.ap.bcv
                 cm.ExecuteNonQuery()
                 '入力あれば品種登録
                 cm.CommandText = _sqlIns_kind()
@@ -147,7 +147,7 @@ Partial Public Class FormPetKind
             Dim intKindId = CInt(dr(W.ap.fxo))
             Dim strKindName = CStr(dr(W.ap.gsy))
             Dim intView = CInt(dr(W.ap.gsz))
-            sb.Append(W.ap.bcn & W.ad.MST_PET_BREED)
+            sb.Append(W.ap.bcn & W.ClsConst.MST_PET_BREED)
             sb.Append(W.ap.gsn)
             sb.Append(W.ap.gta)
             sb.Append(W.ap.gtb)
@@ -174,7 +174,7 @@ Partial Public Class FormPetKind
             Dim intHairColorId = CInt(dr(W.ap.fxo))
             Dim strHairColorName = CStr(dr(W.ap.gsu))
             Dim intView = CInt(dr(W.ap.gsv))
-            sb.Append(W.ap.bcn & W.ad.MST_PET_HAIR_COLOR)
+            sb.Append(W.ap.bcn & W.ClsConst.MST_PET_HAIR_COLOR)
             sb.Append(W.ap.gsn)
             sb.Append(W.ap.gsw)
             sb.Append(W.ap.gsx)
@@ -199,7 +199,7 @@ Partial Public Class FormPetKind
             Dim intCharacterId = CInt(dr(W.ap.fxo))
             Dim strCharacterName = CStr(dr(W.ap.gsq))
             Dim intView = CInt(dr(W.ap.gsr))
-            sb.Append(W.ap.bcn & W.ad.MST_PET_CHARACTER)
+            sb.Append(W.ap.bcn & W.ClsConst.MST_PET_CHARACTER)
             sb.Append(W.ap.gsn)
             sb.Append(W.ap.gss)
             sb.Append(W.ap.gst)
@@ -224,7 +224,7 @@ Partial Public Class FormPetKind
             Dim intBuildId = CInt(dr(W.ap.fxo))
             Dim strBuildName = CStr(dr(W.ap.gsl))
             Dim intView = CInt(dr(W.ap.gsm))
-            sb.Append(W.ap.bcn & W.ad.MST_PET_BUILD)
+            sb.Append(W.ap.bcn & W.ClsConst.MST_PET_BUILD)
             sb.Append(W.ap.gsn)
             sb.Append(W.ap.gso)
             sb.Append(W.ap.gsp)
@@ -250,7 +250,7 @@ Partial Public Class FormPetKind
             For i = .Rows.Fixed To .Rows.Count - 1
                 Dim intPetId = CInt(.Item(i, W.ap.fxo))
                 Dim blnFeed = CBool(.Item(i, W.ap.bim))
-                sb.Append(String.Format(W.ap.gsk, W.ad.MST_PET_KIND, If(blnFeed, W.ap.bhs, W.ap.bhr), intPetId))
+                sb.Append(String.Format(W.ap.gsk, W.ClsConst.MST_PET_KIND, If(blnFeed, W.ap.bhs, W.ap.bhr), intPetId))
             Next
         End With
         Return sb.ToString

@@ -231,27 +231,27 @@ Partial Class FormPetKind
         Friend NotInheritable Class TABLE
             Friend Shared ReadOnly Property MST_PET_KIND() As String
                 Get
-                    Return Global.W.ad.MST_PET_KIND
+                    Return Global.W.ClsConst.MST_PET_KIND
                 End Get
             End Property
             Friend Shared ReadOnly Property MST_PET_BREED() As String
                 Get
-                    Return Global.W.ad.MST_PET_BREED
+                    Return Global.W.ClsConst.MST_PET_BREED
                 End Get
             End Property
             Friend Shared ReadOnly Property MST_PET_HAIR_COLOR() As String
                 Get
-                    Return Global.W.ad.MST_PET_HAIR_COLOR
+                    Return Global.W.ClsConst.MST_PET_HAIR_COLOR
                 End Get
             End Property
             Friend Shared ReadOnly Property MST_PET_CHARACTER() As String
                 Get
-                    Return Global.W.ad.MST_PET_CHARACTER
+                    Return Global.W.ClsConst.MST_PET_CHARACTER
                 End Get
             End Property
             Friend Shared ReadOnly Property MST_PET_BUILD() As String
                 Get
-                    Return Global.W.ad.MST_PET_BUILD
+                    Return Global.W.ClsConst.MST_PET_BUILD
                 End Get
             End Property
         End Class
@@ -263,7 +263,7 @@ Partial Class FormPetKind
     Private NotInheritable Class DB
         Friend Shared ReadOnly Property DBCA() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
     End Class
@@ -273,7 +273,7 @@ Partial Class FormPetKind
         ''' テーブルの全件取得
         ''' </summary>
         Friend Shared Function GetSelect(ByVal table As String) As String
-            Return Global.W.ad.SELECT_ & table
+            Return Global.W.ClsConst.SELECT_ & table
         End Function
     End Class
 

@@ -32,11 +32,11 @@ Partial Public Class FormPrint
 
         Dim reg_path As String = getRegistryPath(target_reg_path)
         With m_printdoc.PrinterSettings.DefaultPageSettings
-            auy = CStr(If(Registry.GetValue(reg_path, W.ad.REG_NAME_PRINTERNAME, Nothing), m_printdoc.PrinterSettings.PrinterName))
-            auz = CStr(If(Registry.GetValue(reg_path, W.ad.REG_NAME_PAPERNAME, Nothing), .PaperSize.PaperName))
-            ava = CStr(Registry.GetValue(reg_path, W.ad.REG_NAME_LANDSCAPE, REG_VALUE_OFF)) = REG_VALUE_ON
-            avc = CStr(Registry.GetValue(reg_path, W.ad.REG_NAME_COLOR, REG_VALUE_OFF)) = REG_VALUE_ON
-            avb = CStr(If(Registry.GetValue(reg_path, W.ad.REG_NAME_SOURCENAME, Nothing), .PaperSource.SourceName))
+            auy = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_PRINTERNAME, Nothing), m_printdoc.PrinterSettings.PrinterName))
+            auz = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_PAPERNAME, Nothing), .PaperSize.PaperName))
+            ava = CStr(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_LANDSCAPE, REG_VALUE_OFF)) = REG_VALUE_ON
+            avc = CStr(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_COLOR, REG_VALUE_OFF)) = REG_VALUE_ON
+            avb = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_SOURCENAME, Nothing), .PaperSource.SourceName))
         End With
 
         'レジストリの設定でPrintDocumentオブジェクトを設定
@@ -147,11 +147,11 @@ Partial Public Class FormPrint
     Private Sub registrySetting()
         Dim reg_path As String = getRegistryPath(target_reg_path)
         With m_printdoc.PrinterSettings
-            Registry.SetValue(reg_path, W.ad.REG_NAME_PRINTERNAME, .PrinterName)
-            Registry.SetValue(reg_path, W.ad.REG_NAME_PAPERNAME, .DefaultPageSettings.PaperSize.PaperName)
-            Registry.SetValue(reg_path, W.ad.REG_NAME_LANDSCAPE, If(.DefaultPageSettings.Landscape, REG_VALUE_ON, REG_VALUE_OFF))
-            Registry.SetValue(reg_path, W.ad.REG_NAME_SOURCENAME, .DefaultPageSettings.PaperSource.SourceName)
-            Registry.SetValue(reg_path, W.ad.REG_NAME_COLOR, If(.DefaultPageSettings.Color, REG_VALUE_ON, REG_VALUE_OFF))
+            Registry.SetValue(reg_path, W.ClsConst.REG_NAME_PRINTERNAME, .PrinterName)
+            Registry.SetValue(reg_path, W.ClsConst.REG_NAME_PAPERNAME, .DefaultPageSettings.PaperSize.PaperName)
+            Registry.SetValue(reg_path, W.ClsConst.REG_NAME_LANDSCAPE, If(.DefaultPageSettings.Landscape, REG_VALUE_ON, REG_VALUE_OFF))
+            Registry.SetValue(reg_path, W.ClsConst.REG_NAME_SOURCENAME, .DefaultPageSettings.PaperSource.SourceName)
+            Registry.SetValue(reg_path, W.ClsConst.REG_NAME_COLOR, If(.DefaultPageSettings.Color, REG_VALUE_ON, REG_VALUE_OFF))
         End With
         auy = m_printdoc.PrinterSettings.PrinterName
         auz = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName

@@ -36,29 +36,29 @@ Partial Public Class FormPrint
         Dim printerPaperName As String = ""
         ' An unlisted report name keeps A4 and leaves printerPaperName empty for the warning text.
         Select Case aux
-            Case W.ad.A4PORT
+            Case W.ClsConst.A4PORT
                 pKind = System.Drawing.Printing.PaperKind.A4
-                printerPaperName = W.ad.A4PORT
-            Case W.ad.A4LAND
+                printerPaperName = W.ClsConst.A4PORT
+            Case W.ClsConst.A4LAND
                 pKind = System.Drawing.Printing.PaperKind.A4Rotated
-                printerPaperName = W.ad.A4LAND
-            Case W.ad.B5PORT
+                printerPaperName = W.ClsConst.A4LAND
+            Case W.ClsConst.B5PORT
                 pKind = System.Drawing.Printing.PaperKind.B5
-                printerPaperName = W.ad.B5PORT
-            Case W.ad.B6LAND
+                printerPaperName = W.ClsConst.B5PORT
+            Case W.ClsConst.B6LAND
                 pKind = System.Drawing.Printing.PaperKind.B6JisRotated
-                printerPaperName = W.ad.B6LAND
-            Case W.ad.POSTCARD
+                printerPaperName = W.ClsConst.B6LAND
+            Case W.ClsConst.POSTCARD
                 pKind = System.Drawing.Printing.PaperKind.JapanesePostcard
-                printerPaperName = W.ad.POSTCARD
-            Case W.ad.HOSPCARD_LAND, W.ad.HOSPCARD_PORT
+                printerPaperName = W.ClsConst.POSTCARD
+            Case W.ClsConst.HOSPCARD_LAND, W.ClsConst.HOSPCARD_PORT
                 pKind = System.Drawing.Printing.PaperKind.Custom
                 printerPaperName = CStr(W.ap.did())
         End Select
 
         ' Registry.GetValue returns the default (the current paper name) when the value is
         ' missing, but Nothing when the key is missing, so the check below is needed.
-        Dim printerP_Name As String = CStr(Microsoft.Win32.Registry.GetValue(getRegKeyName(aux), W.ad.REG_NAME_PAPERNAME, m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName))   '対象印刷規格名(レジストリに保存された印字規格名)
+        Dim printerP_Name As String = CStr(Microsoft.Win32.Registry.GetValue(getRegKeyName(aux), W.ClsConst.REG_NAME_PAPERNAME, m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName))   '対象印刷規格名(レジストリに保存された印字規格名)
 
         Dim pSize As System.Drawing.Printing.PaperSize = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize
         Dim isPrinterHavePaperSize As Boolean = False
@@ -161,7 +161,7 @@ Partial Public Class FormPrint
                     ' A tall-listed sheet prints a portrait card in portrait, while the
                     ' wide-listed case below swaps the orientation so the printed result keeps the
                     ' report's orientation.
-                    If aux = W.ad.HOSPCARD_PORT Then
+                    If aux = W.ClsConst.HOSPCARD_PORT Then
                         Me.rbtn_portrait.Checked = True
                     Else
                         Me.rbtn_landscape.Checked = True
@@ -173,7 +173,7 @@ Partial Public Class FormPrint
                 If _PaperSize.Height >= 216 And _PaperSize.Height <= 217 Then
                     setPaperSize(_PaperSize.PaperName)
                     IsPaperHospCard = True
-                    If aux = W.ad.HOSPCARD_PORT Then
+                    If aux = W.ClsConst.HOSPCARD_PORT Then
                         Me.rbtn_landscape.Checked = True
                     Else
                         Me.rbtn_portrait.Checked = True
@@ -417,19 +417,19 @@ Partial Public Class FormPrint
     ' 印刷用紙の表示
     Private Sub showPaper()
         Select Case aux
-            Case W.ad.A4PORT
+            Case W.ClsConst.A4PORT
                 Me.pbx_sheet.Image = My.Resources.A4Port
-            Case W.ad.A4LAND
+            Case W.ClsConst.A4LAND
                 Me.pbx_sheet.Image = My.Resources.A4Land
-            Case W.ad.B5PORT
+            Case W.ClsConst.B5PORT
                 Me.pbx_sheet.Image = My.Resources.B5Port
-            Case W.ad.B6LAND
+            Case W.ClsConst.B6LAND
                 Me.pbx_sheet.Image = My.Resources.B6Land
-            Case W.ad.POSTCARD
+            Case W.ClsConst.POSTCARD
                 Me.pbx_sheet.Image = My.Resources.PostCard
             ' The card reports leave the sheet picture unchanged.
-            Case W.ad.HOSPCARD_PORT
-            Case W.ad.HOSPCARD_LAND
+            Case W.ClsConst.HOSPCARD_PORT
+            Case W.ClsConst.HOSPCARD_LAND
         End Select
     End Sub
 
@@ -440,21 +440,21 @@ Partial Public Class FormPrint
     ''' <returns></returns>
     Private Function getRegKeyName(ByVal reportName As String) As String
         ' An unlisted report name returns just the root key.
-        Dim keyName As String = W.ad.REG_KEYNAME_ROOT
+        Dim keyName As String = W.ClsConst.REG_KEYNAME_ROOT
         Select Case reportName
-            Case W.ad.A4LAND
+            Case W.ClsConst.A4LAND
                 keyName = keyName & CStr(W.ap.dhm())
-            Case W.ad.A4PORT
+            Case W.ClsConst.A4PORT
                 keyName = keyName & CStr(W.ap.dhn())
-            Case W.ad.B6LAND
+            Case W.ClsConst.B6LAND
                 keyName = keyName & CStr(W.ap.dho())
-            Case W.ad.B5PORT
+            Case W.ClsConst.B5PORT
                 keyName = keyName & CStr(W.ap.dhp())
-            Case W.ad.POSTCARD
+            Case W.ClsConst.POSTCARD
                 keyName = keyName & CStr(W.ap.dhq())
-            Case W.ad.HOSPCARD_PORT
+            Case W.ClsConst.HOSPCARD_PORT
                 keyName = keyName & CStr(W.ap.dhr())
-            Case W.ad.HOSPCARD_LAND
+            Case W.ClsConst.HOSPCARD_LAND
                 keyName = keyName & CStr(W.ap.dhs())
         End Select
         Return keyName

@@ -34,7 +34,7 @@ Partial Public Class FormPvntNomi
             Return ""
         End If
         Dim sb As New StringBuilder
-        sb.Append("DELETE FROM " & W.ad.MST_PVNT_NOMI & " WHERE " & W.ap.gll() & " IN (")
+        sb.Append("DELETE FROM " & W.ClsConst.MST_PVNT_NOMI & " WHERE " & W.ap.gll() & " IN (")
         For i As Integer = 0 To deletedKeys.Count - 1
             sb.Append(If(i = 0, "", ", ") & "@d" & i)
         Next
@@ -49,7 +49,7 @@ Partial Public Class FormPvntNomi
         Dim sb As New StringBuilder
         For i As Integer = 0 To existingKeys.Count - 1
             Dim p As String = "@u" & i & "_"
-            sb.Append("UPDATE " & W.ad.MST_PVNT_NOMI & " SET ")
+            sb.Append("UPDATE " & W.ClsConst.MST_PVNT_NOMI & " SET ")
             sb.Append(W.ap.gkw() & " = " & p & "name, ")
             sb.Append(W.ap.gkx() & " = " & p & "kind, ")
             sb.Append(W.ap.gky() & " = " & p & "visible, ")

@@ -13,7 +13,7 @@ Public Class FormPvntNomi
     Private Sub FormPvntNomi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         '類別名を取得
-        Using kindAdapter As New SqlDataAdapter(W.ap.bcw() & W.ad.MST_PET_KIND, W.ad.W)
+        Using kindAdapter As New SqlDataAdapter(W.ap.bcw() & W.ClsConst.MST_PET_KIND, W.ClsConst.CONN_STR_1)
             ' If loading fails, the table is left empty and no error is shown.
             Try
                 Call kindAdapter.Fill(dtKind)
@@ -22,7 +22,7 @@ Public Class FormPvntNomi
         End Using
 
         '名目をDBから取得する
-        Using nomiAdapter As New SqlDataAdapter(W.ap.bcw() & W.ad.MST_PVNT_NOMI, W.ad.W)
+        Using nomiAdapter As New SqlDataAdapter(W.ap.bcw() & W.ClsConst.MST_PVNT_NOMI, W.ClsConst.CONN_STR_1)
             Try
                 Call nomiAdapter.Fill(dtNomi)
             Catch ex As Exception
@@ -32,7 +32,7 @@ Public Class FormPvntNomi
         Call W.CommonModule.SetC1FlexGridBase(c1fg_nomi)
         Call W.CommonModule.SetC1RowGlyph(c1fg_nomi)
 
-        c1fg_nomi.Styles.Add(STYLE_INVISIBLE_A).BackColor = W.ad.colorG1
+        c1fg_nomi.Styles.Add(STYLE_INVISIBLE_A).BackColor = W.ClsConst.colorG1
         c1fg_nomi.Styles.Add(STYLE_VISIBLE).BackColor = Color.White
 
         '表示設定
@@ -351,7 +351,7 @@ Public Class FormPvntNomi
 
             Call SplitKeyIds(existingKeys, deletedKeys)
 
-            Using cn As New SqlConnection(W.ad.W)
+            Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                 Dim cmd As SqlCommand = cn.CreateCommand
 
                 cn.Open()
@@ -397,7 +397,7 @@ Public Class FormPvntNomi
 
         '名目マスターからDTへ一旦取得する
         Dim dtMaster As New DataTable
-        Using masterAdapter As New SqlDataAdapter(W.ap.bcw() & W.ad.MST_PVNT_NOMI, W.ad.W)
+        Using masterAdapter As New SqlDataAdapter(W.ap.bcw() & W.ClsConst.MST_PVNT_NOMI, W.ClsConst.CONN_STR_1)
             ' The master is read again at save time, so keys removed here are compared with what
             ' the database holds now.
             Call masterAdapter.Fill(dtMaster)
@@ -428,7 +428,7 @@ Public Class FormPvntNomi
             Dim sortIndex As Integer = CInt(nomiRow.Item(W.ap.gkz()))
             Dim tekiyou As String = If(IsDBNull(nomiRow.Item(W.ap.bfz())), Nothing, CStr(nomiRow.Item(W.ap.bfz())))
 
-            Call sb.Append(W.ap.bcn() & W.ad.MST_PVNT_NOMI)
+            Call sb.Append(W.ap.bcn() & W.ClsConst.MST_PVNT_NOMI)
             Call sb.Append(W.ap.gla())
             Call sb.Append(W.ap.glb())
             Call sb.Append(W.ap.glc())

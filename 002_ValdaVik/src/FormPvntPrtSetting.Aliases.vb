@@ -26,12 +26,12 @@ Partial Public Class FormPvntPrtSetting
     Private NotInheritable Class bunsho
         Friend Shared ReadOnly Property MST_PRT_SETTING As String
             Get
-                Return W.ad.MST_PRT_SETTING
+                Return W.ClsConst.MST_PRT_SETTING
             End Get
         End Property
         Friend Shared ReadOnly Property MST_PRT_POS As String
             Get
-                Return W.ad.MST_PRT_POS
+                Return W.ClsConst.MST_PRT_POS
             End Get
         End Property
     End Class

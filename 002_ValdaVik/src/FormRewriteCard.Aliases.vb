@@ -337,12 +337,12 @@ Partial Public Class FormRewriteCard
     Private NotInheritable Class DbInfo
         Friend Shared ReadOnly Property ConnectionString As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_SPEC_ACCNT_SETTING As String
             Get
-                Return Global.W.ad.MST_SPEC_ACCNT_SETTING
+                Return Global.W.ClsConst.MST_SPEC_ACCNT_SETTING
             End Get
         End Property
         ''' <summary>再交付カードの印字内容 (コーナー) テーブル</summary>

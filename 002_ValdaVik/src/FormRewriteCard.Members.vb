@@ -77,19 +77,19 @@ Partial Public Class FormRewriteCard
     Private NotInheritable Class Common64
         Friend Shared ReadOnly Property sql_str As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property sql_str7 As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
     End Class
 
     Private Shared ReadOnly Property DBConnstr As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
 #End Region
@@ -121,14 +121,14 @@ Partial Public Class FormRewriteCard
 
     '外部プログラム
     Private Const DeviceManagerCmd As String = "devmgmt.msc"
-    Private Shared ReadOnly RoikoProgDir As String = Global.W.ad.PATH_SYS
-    Private Shared ReadOnly app_path As String = Global.W.ad.PATH_SYS
+    Private Shared ReadOnly RoikoProgDir As String = Global.W.ClsConst.PATH_SYS
+    Private Shared ReadOnly app_path As String = Global.W.ClsConst.PATH_SYS
 
     '色
     Private Shared ReadOnly f_black As Color = Color.Black
     Private Shared ReadOnly f_gray As Color = Color.Gray
     Private Shared ReadOnly f_red As Color = Color.Red
-    Private Shared ReadOnly appHeaderBkColor As Color = Global.W.ad.colorB2
+    Private Shared ReadOnly appHeaderBkColor As Color = Global.W.ClsConst.colorB2
     Private Shared ReadOnly disableColor As Color = SystemColors.Control
 
     'メッセージ・SQL・レジストリ・印字見本

@@ -86,7 +86,7 @@ Partial Public Class FormRyokin
             Else
                 駐車場KEY = Replace(CType(r(W.ap.ffa()), String), W.ap.bcr, W.ap.bsr)
             End If
-            sb.Append(W.ap.bcn() & W.ad.TMP_RYOKIN)
+            sb.Append(W.ap.bcn() & W.ClsConst.TMP_RYOKIN)
             sb.Append(W.ap.fli())
             sb.Append(W.ap.fkn())
             sb.Append(W.ap.fko())
@@ -144,7 +144,7 @@ Partial Public Class FormRyokin
             Else
                 優先順位 = 0
             End If
-            sb.Append(W.ap.bcn() & W.ad.TMP_RYOKIN_CATEGORY)
+            sb.Append(W.ap.bcn() & W.ClsConst.TMP_RYOKIN_CATEGORY)
             sb.Append(W.ap.fli())
             sb.Append(W.ap.fle())
             sb.Append(W.ap.flf())
@@ -166,15 +166,15 @@ Partial Public Class FormRyokin
     ''' </summary>
     Private Sub 印書()
 
-        Dim cn As New SqlClient.SqlConnection(W.ad.W)
+        Dim cn As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
         Try
             Dim cmd As SqlClient.SqlCommand = cn.CreateCommand()
             cn.Open()
             Try
 
-                cmd.CommandText = W.ap.cti & W.ad.TMP_RYOKIN
+                cmd.CommandText = W.ap.cti & W.ClsConst.TMP_RYOKIN
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = W.ap.cti & W.ad.TMP_RYOKIN_CATEGORY
+                cmd.CommandText = W.ap.cti & W.ClsConst.TMP_RYOKIN_CATEGORY
                 cmd.ExecuteNonQuery()
 
             Catch ex As Exception
@@ -187,7 +187,7 @@ Partial Public Class FormRyokin
                 cn.Dispose()
             End If
         End Try
-        W.CommonModule.SetRegValue_System(W.ad.REG_NAME_RYOKIN_TEMP_UPDATE, "")
+        W.CommonModule.SetRegValue_System(W.ClsConst.REG_NAME_RYOKIN_TEMP_UPDATE, "")
 
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class FormRyokin
             Else
                 優先順位 = W.ap.bhr
             End If
-            sb.Append(W.ap.bcn() & W.ad.MST_RYOKIN_CATEGORY & W.ap.bco())
+            sb.Append(W.ap.bcn() & W.ClsConst.MST_RYOKIN_CATEGORY & W.ap.bco())
             sb.Append(W.ap.erx())
             sb.Append(W.ap.fle())
             sb.Append(W.ap.flf())
@@ -231,7 +231,7 @@ Partial Public Class FormRyokin
     ''' <returns>MST_RYOKINのSQL文</returns>
     Private Function データテーブルをSQL文に変換して返す(ByVal dt As DataTable) As String
         Dim sb As New StringBuilder()
-        sb.Append(W.ap.fkl() & W.ad.MST_RYOKIN & W.ap.fkm())
+        sb.Append(W.ap.fkl() & W.ClsConst.MST_RYOKIN & W.ap.fkm())
         For Each r As DataRow In dt.Rows
             Dim 顧客CD As String = CStr(r(W.ap.erx()))
             Dim 連番 = CStr(r(W.ap.bfz()))
@@ -317,7 +317,7 @@ Partial Public Class FormRyokin
             Else
                 駐車場KEY = Replace(CStr(r(W.ap.ffa())), W.ap.bcr, W.ap.bsr)
             End If
-            sb.Append(W.ap.bcn() & W.ad.MST_RYOKIN & W.ap.bco())
+            sb.Append(W.ap.bcn() & W.ClsConst.MST_RYOKIN & W.ap.bco())
             sb.Append(W.ap.erx())
             sb.Append(W.ap.fkn())
             sb.Append(W.ap.fko())
@@ -355,7 +355,7 @@ Partial Public Class FormRyokin
             sb.Append(W.ap.bel() & 駐車場KEY & W.ap.bcr())
             sb.Append(W.ap.bct())
         Next
-        sb.Append(W.ap.fkl() & W.ad.MST_RYOKIN & W.ap.fld())
+        sb.Append(W.ap.fkl() & W.ClsConst.MST_RYOKIN & W.ap.fld())
         Return sb.ToString
     End Function
 
@@ -367,7 +367,7 @@ Partial Public Class FormRyokin
         Dim sql As String = o()
         If sql = "" Then Return True
 
-        Dim cn As New SqlClient.SqlConnection(W.ad.bal)
+        Dim cn As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_2)
         Try
             Dim cmd As SqlClient.SqlCommand = cn.CreateCommand()
             cn.Open()

@@ -168,11 +168,11 @@ Partial Public Class FormRyokin
         If Calls.ccny(dlg_parent.rbtn_target_master) = True Then
             dt_materials_use = New DataTable
             ' Using disposes each adapter even if the fill throws.
-            Using da1 As New SqlClient.SqlDataAdapter(Calls.cdmj(W.ap.bcw, W.ad.MST_RYOKIN), W.ad.W)
+            Using da1 As New SqlClient.SqlDataAdapter(Calls.cdmj(W.ap.bcw, W.ClsConst.MST_RYOKIN), W.ClsConst.CONN_STR_1)
                 Calls.cdna(da1, dt_materials_use)
             End Using
             dt_category_use = New DataTable
-            Using da2 As New SqlClient.SqlDataAdapter(Calls.cdmk(W.ap.bcw, W.ad.MST_RYOKIN_CATEGORY), W.ad.W)
+            Using da2 As New SqlClient.SqlDataAdapter(Calls.cdmk(W.ap.bcw, W.ClsConst.MST_RYOKIN_CATEGORY), W.ClsConst.CONN_STR_1)
                 Calls.cdnb(da2, dt_category_use)
             End Using
         Else

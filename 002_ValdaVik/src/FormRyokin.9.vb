@@ -72,17 +72,17 @@ Partial Public Class FormRyokin
         End Set
     End Property
 
-    ''' <summary>接続文字列 (W.ad.W)</summary>
+    ''' <summary>接続文字列 (W.ClsConst.CONN_STR_1)</summary>
     Private Shared ReadOnly Property ConnectionString As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 
-    ''' <summary>接続文字列 (W.ad.W)</summary>
+    ''' <summary>接続文字列 (W.ClsConst.CONN_STR_1)</summary>
     Private Shared ReadOnly Property SqlServerDataAccess As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

@@ -9,7 +9,7 @@ Partial Public Class FormRyokin
         EraseNotice()
         ' A failed write shows its error (Er) and keeps the form open with its edits.
         If もとへデータベースの更新() Then
-            W.CommonModule.SetRegValue_System(W.ad.REG_NAME_RYOKIN_TEMP_UPDATE, Now.ToString())
+            W.CommonModule.SetRegValue_System(W.ClsConst.REG_NAME_RYOKIN_TEMP_UPDATE, Now.ToString())
             _return_value = Result.Suspend
             Me.Close()
         End If

@@ -55,7 +55,7 @@ Public Class FormSetRyokin
         '確定
         If MessageBox.Show(ap.Pub_Msg.MSG_QUESITON012, ap.Pub_Msg.MSG_TITLE_DEFAULT, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
 
-            Dim cn As New SqlConnection(ad.W)
+            Dim cn As New SqlConnection(ClsConst.CONN_STR_1)
             Try
                 Dim cm As SqlCommand = cn.CreateCommand
                 cn.Open()
@@ -67,10 +67,10 @@ Public Class FormSetRyokin
 
 
                     'マスタテーブル 削除
-                    cm.CommandText = "DELETE FROM " & ad.MST_SPECSET & ap.Str_DelEnd
+                    cm.CommandText = "DELETE FROM " & ClsConst.MST_SPECSET & ap.Str_DelEnd
                     cm.ExecuteNonQuery()
                     '詳細テーブル 削除
-                    cm.CommandText = "DELETE FROM " & ad.MST_SPECSET_DETAIL & ap.Str_DelEnd
+                    cm.CommandText = "DELETE FROM " & ClsConst.MST_SPECSET_DETAIL & ap.Str_DelEnd
                     cm.ExecuteNonQuery()
 
                     'マスタテーブル 挿入
@@ -142,7 +142,7 @@ Public Class FormSetRyokin
         For Each dr As DataRow In tb_specset.Rows
             Dim idx As Integer = dr(ap.Com_Col.SET_ID)
             Dim specname As String = dr(ap.Com_Col.SET_NAME)
-            InsSQL.Append("INSERT INTO " & ad.MST_SPECSET & ap.Str_InsTbl)
+            InsSQL.Append("INSERT INTO " & ClsConst.MST_SPECSET & ap.Str_InsTbl)
             InsSQL.Append(ap.Str_Null)
             InsSQL.Append(ap.Str_Values)
             InsSQL.Append(ap.Str_SQuart & idx & ap.Str_ValSep & Replace(specname, "'", "''") & ap.Str_SQuart)
@@ -171,7 +171,7 @@ Public Class FormSetRyokin
                 cls_id = dr(ap.Com_Col.PRCCLSS_ID)
                 itm_id = dr(ap.Com_Col.PRCITM_ID)
                 Dim prc As Integer = dr(ap.Com_Col.UNITPRICE)
-                InsSQL.Append("INSERT INTO " & ad.MST_SPECSET_DETAIL & ap.Str_InsTbl)
+                InsSQL.Append("INSERT INTO " & ClsConst.MST_SPECSET_DETAIL & ap.Str_InsTbl)
                 InsSQL.Append(ap.Com_Col.SET_ID)
                 InsSQL.Append(ap.Str_DetailCol2)
                 InsSQL.Append(ap.Str_DetailCol3)
@@ -193,8 +193,8 @@ Public Class FormSetRyokin
 
         Dim SelSQL As String
         'マスタ情報
-        SelSQL = ap.Str_Select & ap.Str_Asterisk & ap.Str_From & ad.MST_SPECSET & ap.Str_OrderBy & ap.Str_SET_ID 'Added IDX 2016.02.15
-        Using da As New SqlDataAdapter(SelSQL, ad.W)
+        SelSQL = ap.Str_Select & ap.Str_Asterisk & ap.Str_From & ClsConst.MST_SPECSET & ap.Str_OrderBy & ap.Str_SET_ID 'Added IDX 2016.02.15
+        Using da As New SqlDataAdapter(SelSQL, ClsConst.CONN_STR_1)
             ' The SET_ID primary key makes the table reject a second row with the same SET_ID.
             da.Fill(tb_specset)
             'マスタ　主キー設定
@@ -308,10 +308,10 @@ Public Class FormSetRyokin
         SelSQL &= "r." & ap.Com_Col.RYOSTA_DATE & ap.Str_Comma
         SelSQL &= "r." & ap.Com_Col.RYOFIN_DATE & ap.Str_Comma
         SelSQL &= "rc." & ap.Com_Col.CATEGORY_NAME
-        SelSQL &= ap.Str_From & ad.MST_SPECSET_DETAIL & ap.Str_sp & "sd" & ap.Str_Comma
-        SelSQL &= ap.Str_sp & ad.MST_RYOKIN & ap.Str_sp & "r"
+        SelSQL &= ap.Str_From & ClsConst.MST_SPECSET_DETAIL & ap.Str_sp & "sd" & ap.Str_Comma
+        SelSQL &= ap.Str_sp & ClsConst.MST_RYOKIN & ap.Str_sp & "r"
         SelSQL &= ap.Str_Comma
-        SelSQL &= ap.Str_sp & ad.MST_RYOKIN_CATEGORY & ap.Str_sp & "rc"
+        SelSQL &= ap.Str_sp & ClsConst.MST_RYOKIN_CATEGORY & ap.Str_sp & "rc"
         ' This is an inner join, so detail rows with no matching fee item or category are never
         ' loaded, and confirm does not write them back after the full delete.
         SelSQL &= ap.Str_Where _
@@ -324,7 +324,7 @@ Public Class FormSetRyokin
             & "sd." & ap.Com_Col.SET_ID & ap.Str_Comma _
             & "sd." & ap.Com_Col.PRCCLSS_ID & ap.Str_Comma _
             & "sd." & ap.Com_Col.PRCITM_ID
-        Using da As New SqlDataAdapter(SelSQL, ad.W)
+        Using da As New SqlDataAdapter(SelSQL, ClsConst.CONN_STR_1)
             Try
                 da.Fill(tb_specset_data)
             Catch ex As Exception

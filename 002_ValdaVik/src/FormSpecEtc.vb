@@ -14,30 +14,30 @@ Public Class FormSpecEtc
         ' untouched.
         If (New DialogSpecEtcCreditCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ReLoadTables(W.ClsConst.MST_SPEC_ACCNT_SETTING)
             ' Only the credit-card dialog also reloads the credit-card table.
-            W.CommonModule.ReLoadTables(W.ad.MST_CREDITCARD)
+            W.CommonModule.ReLoadTables(W.ClsConst.MST_CREDITCARD)
             W.CommonModule.ShowNotice(W.ap.eqa, Me)
         End If
     End Sub
     Private Sub btn_tax_Click(sender As Object, e As EventArgs) Handles btn_tax.Click
         If (New DialogSpecEtcTax).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ReLoadTables(W.ClsConst.MST_SPEC_ACCNT_SETTING)
             W.CommonModule.ShowNotice(W.ap.epz, Me)
         End If
     End Sub
     Private Sub btn_spec_attending_Click(sender As Object, e As EventArgs) Handles btn_spec_attending.Click
         If (New DialogSpecEtcByAttending).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ReLoadTables(W.ClsConst.MST_SPEC_ACCNT_SETTING)
             W.CommonModule.ShowNotice(W.ap.epy, Me)
         End If
     End Sub
     Private Sub btn_pt_Click(sender As Object, e As EventArgs) Handles btn_pt.Click
         If (New DialogSpecEtcPoint).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             'MstAccntSettingリロード
-            W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+            W.CommonModule.ReLoadTables(W.ClsConst.MST_SPEC_ACCNT_SETTING)
             W.CommonModule.ShowNotice(W.ap.epx, Me)
         End If
     End Sub
@@ -48,10 +48,10 @@ Public Class FormSpecEtc
 
         Dim dt As New DataTable
         Try
-            Using cn As New SqlConnection(W.ad.W)
+            Using cn As New SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 With cn.CreateCommand
-                    .CommandText = W.ap.bcw & W.ad.MST_PW & W.ap.bcv
+                    .CommandText = W.ap.bcw & W.ClsConst.MST_PW & W.ap.bcv
                     dt.Load(.ExecuteReader)
                 End With
             End Using
@@ -86,7 +86,7 @@ Public Class FormSpecEtc
             If retP = True Then
                 Using ds As New DialogSpecEtcLog
                     If ds.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                        W.CommonModule.ReLoadTables(W.ad.MST_SPEC_ACCNT_SETTING)
+                        W.CommonModule.ReLoadTables(W.ClsConst.MST_SPEC_ACCNT_SETTING)
                         W.CommonModule.ShowNotice(W.ap.epw, Me)
                     End If
                 End Using

@@ -1,4 +1,4 @@
-' FormUserFlag: the SQL pieces and column names of MST_USER_FLAG and the messages, the connection W.ad.W.
+' FormUserFlag: the SQL pieces and column names of MST_USER_FLAG and the messages, the connection W.ClsConst.CONN_STR_1.
 Partial Class FormUserFlag
 
     Private NotInheritable Class ResFormUserFlagCommon
@@ -86,12 +86,12 @@ Partial Class FormUserFlag
     Private NotInheritable Class Def
         Friend Shared ReadOnly Property ConnectionString() As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property MST_USER_FLAG() As String
             Get
-                Return Global.W.ad.MST_USER_FLAG
+                Return Global.W.ClsConst.MST_USER_FLAG
             End Get
         End Property
     End Class

@@ -102,7 +102,7 @@ Partial Class FormVetStaff
     ''' 一覧から消えた獣医を削除するSQL (IDのリストが空なら空文字)。値はパラメータで渡す
     ''' </summary>
     Private Function delete_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_VET, ripSRC.vet_id, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ClsConst.MST_VET, ripSRC.vet_id, ids)
     End Function
 
     ''' <summary>
@@ -113,7 +113,7 @@ Partial Class FormVetStaff
         Dim sb As New System.Text.StringBuilder()
         For i As Integer = 0 To ids.Count - 1
             Dim dr As DataRow = dt_vet.Select(ripSRC.vet_id + "=" + CStr(ids(i)))(0)
-            sb.Append("UPDATE " + ad.MST_VET + " SET ")
+            sb.Append("UPDATE " + ClsConst.MST_VET + " SET ")
             sb.Append(ripSRC.vet_name_eng + " = @eng" & i)
             sb.Append("," + ripSRC.vet_name_kana + " = @kana" & i)
             sb.Append("," + ripSRC.vet_owner_name + " = @owner" & i)
@@ -132,7 +132,7 @@ Partial Class FormVetStaff
     ''' 一覧から消えたスタッフを削除するSQL (IDのリストが空なら空文字)
     ''' </summary>
     Private Function staff_delete_some_vetContStaffCont(ByVal cmd As SqlClient.SqlCommand, ByVal ids As List(Of Integer)) As String
-        Return W.CommonModule.DeleteByIdsSql(cmd, ad.MST_STAFF, ripSRC.staff_id, ids)
+        Return W.CommonModule.DeleteByIdsSql(cmd, ClsConst.MST_STAFF, ripSRC.staff_id, ids)
     End Function
 
     ''' <summary>
@@ -143,7 +143,7 @@ Partial Class FormVetStaff
         Dim sb As New System.Text.StringBuilder()
         For i As Integer = 0 To ids.Count - 1
             Dim dr As DataRow = dt_staff.Select(ripSRC.staff_id + "=" + CStr(ids(i)))(0)
-            sb.Append("UPDATE " + ad.MST_STAFF + " SET ")
+            sb.Append("UPDATE " + ClsConst.MST_STAFF + " SET ")
             sb.Append(ripSRC.staff_name_kana + " = @kana" & i)
             sb.Append("," + ripSRC.staff_tel_no + " = @tel" & i)
             sb.Append("," + ripSRC.sort + " = @sort" & i)

@@ -26,7 +26,7 @@ Public Class FormVetStaff
 
         VetRefresh()
         StaffRefresh()
-        Dim da_spec As New SqlDataAdapter(ripSQL.ffConf_show_vet_by_attending_on_select_vet + ad.MST_SPEC_ACCNT_SETTING, ad.g_W_ConnectionString)
+        Dim da_spec As New SqlDataAdapter(ripSQL.ffConf_show_vet_by_attending_on_select_vet + ClsConst.MST_SPEC_ACCNT_SETTING, ClsConst.CONN_STR_1)
         Try
             Dim dt_spec As New DataTable
             da_spec.Fill(dt_spec)
@@ -101,7 +101,7 @@ Public Class FormVetStaff
 
         'Vetの項目保持マスタ取得
         dt_vet.Clear()
-        Dim da_vet As New SqlDataAdapter(ripSQL.fMstGet_adapter + ad.MST_VET + ripSQL.fCon_adapter_order_by_sort + ripSQL.seq + ripSQL.fCon_adapter_order_by_desc, ad.g_W_ConnectionString)
+        Dim da_vet As New SqlDataAdapter(ripSQL.fMstGet_adapter + ClsConst.MST_VET + ripSQL.fCon_adapter_order_by_sort + ripSQL.seq + ripSQL.fCon_adapter_order_by_desc, ClsConst.CONN_STR_1)
         Try
             da_vet.Fill(dt_vet)
         Finally
@@ -304,7 +304,7 @@ Public Class FormVetStaff
     Private Sub StaffRefresh()
 
         dt_staff.Clear()
-        Dim da_staff As New SqlDataAdapter(ripSQL.fMstGet_adapter + ad.MST_STAFF + ripSQL.fCon_adapter_order_by_sort + ripSQL.sort, ad.g_W_ConnectionString)
+        Dim da_staff As New SqlDataAdapter(ripSQL.fMstGet_adapter + ClsConst.MST_STAFF + ripSQL.fCon_adapter_order_by_sort + ripSQL.sort, ClsConst.CONN_STR_1)
         Try
             da_staff.Fill(dt_staff)
         Finally
@@ -505,7 +505,7 @@ Public Class FormVetStaff
         Dim staff_AfterBolder_id_list_no As New List(Of Integer)
         staff_ChangeBolder_id_info(staff_AfterBolder_id_list_em, staff_AfterBolder_id_list_no)
 
-        Dim db As New SqlConnection(ad.g_W_ConnectionString)
+        Dim db As New SqlConnection(ClsConst.CONN_STR_1)
         Try
             Dim sc As SqlCommand = db.CreateCommand()
             db.Open()
@@ -573,7 +573,7 @@ Public Class FormVetStaff
     ''' </summary>
     Private Sub vet_ChangeBolder_id_info(ByRef em_list As List(Of Integer), ByRef no_list As List(Of Integer))
         Dim dt_db As New DataTable()
-        Dim da_vet As New SqlDataAdapter(ripSQL.fMstGet_adapter + ad.MST_VET, ad.g_W_ConnectionString)
+        Dim da_vet As New SqlDataAdapter(ripSQL.fMstGet_adapter + ClsConst.MST_VET, ClsConst.CONN_STR_1)
         Try
             da_vet.Fill(dt_db)
         Finally
@@ -612,7 +612,7 @@ Public Class FormVetStaff
             sc.Parameters.AddWithValue("@vet_kana" + CStr(pno), name_kana)
             sc.Parameters.AddWithValue("@vet_owner" + CStr(pno), owner_name)
 
-            sb.Append("INSERT INTO " + ad.MST_VET)
+            sb.Append("INSERT INTO " + ClsConst.MST_VET)
             sb.Append(" (" + ripSRC.vet_name_eng)
             sb.Append("," + ripSRC.vet_name_kana)
             sb.Append("," + ripSRC.vet_owner_name)
@@ -636,7 +636,7 @@ Public Class FormVetStaff
     ''' </summary>
     Private Sub staff_ChangeBolder_id_info(ByRef em_list As List(Of Integer), ByRef no_list As List(Of Integer))
         Dim dt_db As New DataTable()
-        Dim da_staff As New SqlDataAdapter(ripSQL.fMstGet_adapter + ad.MST_STAFF, ad.g_W_ConnectionString)
+        Dim da_staff As New SqlDataAdapter(ripSQL.fMstGet_adapter + ClsConst.MST_STAFF, ClsConst.CONN_STR_1)
         Try
             da_staff.Fill(dt_db)
         Finally
@@ -669,7 +669,7 @@ Public Class FormVetStaff
             sc.Parameters.AddWithValue("@staff_kana" + CStr(pno), name_kana)
             sc.Parameters.AddWithValue("@staff_tel" + CStr(pno), tel_no)
 
-            sb.Append("INSERT INTO " + ad.MST_STAFF)
+            sb.Append("INSERT INTO " + ClsConst.MST_STAFF)
             sb.Append(" (" + ripSRC.staff_name_kana)
             sb.Append("," + ripSRC.staff_tel_no)
             sb.Append("," + ripSRC.sort)

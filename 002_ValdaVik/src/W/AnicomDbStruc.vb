@@ -3,12 +3,12 @@ Namespace Global.W
     Friend NotInheritable Class AnicomDbStruc
         Friend Shared ReadOnly Property MST_INS As String
             Get
-                Return ad.MST_INS
+                Return ClsConst.MST_INS
             End Get
         End Property
         Friend Shared ReadOnly Property MST_INS_PLAN As String
             Get
-                Return ad.MST_INS_PLAN
+                Return ClsConst.MST_INS_PLAN
             End Get
         End Property
     End Class

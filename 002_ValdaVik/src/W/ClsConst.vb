@@ -71,6 +71,9 @@ Partial Class ClsConst
     Public Shared ReadOnly MST_PVNT_PRT_FILA_KENSA_CO As String = SystemName.MasterPrevantPrintFilaKensa
     Public Shared ReadOnly MST_PVNT_PRT_FILA_MONTH As String = SystemName.MasterPrevantPrintFilaMonth
     Public Shared ReadOnly MST_PVNT_PRT_NEKO_KENSA_CO As String = SystemName.MasterPrevantPrintNekoKensa
+    Public Shared ReadOnly MST_PVNT_POSTPONE_REASON As String = SystemName.MasterPrevantPostponeReason
+    Public Shared ReadOnly MST_PVNT_PRODUCT_MANUFACTURER As String = SystemName.MasterPrevantProductManufacturer
+    Public Shared ReadOnly MST_PVNT_PRODUCT_NAME As String = SystemName.MasterPrevantProductName
     Public Shared ReadOnly MST_RYOKIN As String = SystemName.MasterRyokin
     Public Shared ReadOnly TMP_RYOKIN As String = SystemName.TableTempRyokin
     Public Shared ReadOnly MST_RYOKIN_CATEGORY As String = SystemName.MasterRyokinCategory
@@ -153,6 +156,10 @@ Partial Class ClsConst
     Friend Shared ReadOnly VIEW_HIS_DOC As String = ViewName.ViewHistoryDoc
     Friend Shared ReadOnly VIEW_SLIP As String = ViewName.ViewSlip
     Friend Shared ReadOnly VIEW_HIS_WEB_ORDER_DETAIL As String = ViewName.ViewHistoryWebOrderDetail
+
+    Public Const SELECT_ As String = "SELECT * FROM "
+    Public Const UPDATE_ As String = "UPDATE "
+    Public Const _SET As String = " SET "
 
 #Region "レジストリキー"
 

@@ -103,7 +103,7 @@ Partial Friend Class CommonConst
     End Property
     Friend Shared ReadOnly Property CN_DB() As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
     Friend Shared ReadOnly Property CO_S() As String

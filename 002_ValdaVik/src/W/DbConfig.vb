@@ -3,12 +3,12 @@
 Friend NotInheritable Class DbConfig
     Friend Shared ReadOnly Property con As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
     Friend Shared ReadOnly Property mst_spec_accnt_setting As String
         Get
-            Return Global.W.ad.MST_SPEC_ACCNT_SETTING
+            Return Global.W.ClsConst.MST_SPEC_ACCNT_SETTING
         End Get
     End Property
     Friend Shared ReadOnly Property mst_co As String

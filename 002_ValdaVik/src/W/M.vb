@@ -59,7 +59,7 @@ Friend Class M
         '医療機関名称
         Dim ret As Boolean = False
 
-        Dim adapt As New System.Data.SqlClient.SqlDataAdapter(My.Resources.sqlCmnSelect & ad.MST_CLINIC, ad.W)
+        Dim adapt As New System.Data.SqlClient.SqlDataAdapter(My.Resources.sqlCmnSelect & ClsConst.MST_CLINIC, ClsConst.CONN_STR_1)
         ' Errors from Fill or from the conversions are not caught here. Finally only disposes the
         ' adapter.
         Try
@@ -116,11 +116,11 @@ Friend Class M
     Friend Shared Function GetTaxType() As TaxType
 
         Dim resultType As TaxType = TaxType.Free   '消費税の種別（戻り値）
-        Using conn As New SqlClient.SqlConnection(ad.W)
+        Using conn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
             Try
                 conn.Open()
                 Dim cmd As SqlClient.SqlCommand = conn.CreateCommand()
-                cmd.CommandText = My.Resources.sqlSelectTaxType & ad.MST_SPEC_ACCNT_SETTING _
+                cmd.CommandText = My.Resources.sqlSelectTaxType & ClsConst.MST_SPEC_ACCNT_SETTING _
         & My.Resources.whereIdOneRec
 
                 ' ExecuteScalar returns the first column of the first row. A DBNull fails the

@@ -2,17 +2,17 @@
 Partial Friend NotInheritable Class TableName
     Friend Shared ReadOnly Property W As String
         Get
-            Return Global.W.ad.W
+            Return Global.W.ClsConst.CONN_STR_1
         End Get
     End Property
     Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
         Get
-            Return Global.W.ad.MST_BLOOD_EXAM_ITEM
+            Return Global.W.ClsConst.MST_BLOOD_EXAM_ITEM
         End Get
     End Property
     Friend Shared ReadOnly Property TMP_BLOOD_EXAM_ITEM As String
         Get
-            Return Global.W.ad.TMP_BLOOD_EXAM_ITEM
+            Return Global.W.ClsConst.TMP_BLOOD_EXAM_ITEM
         End Get
     End Property
 End Class

@@ -2,7 +2,7 @@
 Partial Friend NotInheritable Class TableNames
     Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
         Get
-            Return Global.W.ad.MST_BLOOD_EXAM_ITEM
+            Return Global.W.ClsConst.MST_BLOOD_EXAM_ITEM
         End Get
     End Property
 End Class

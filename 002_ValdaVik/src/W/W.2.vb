@@ -9,15 +9,15 @@ Namespace Global.W
         '接続
         Friend Shared ReadOnly Property CN_STRING As String
             Get
-                Return ad.W
+                Return ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property CN_STRING_MASTER As String
             Get
-                Return ad.bal
+                Return ClsConst.CONN_STR_2
             End Get
         End Property
-        Friend Shared ReadOnly DB_NAME As String = ad.CONN_NAME_1
+        Friend Shared ReadOnly DB_NAME As String = ClsConst.CONN_NAME_1
         Friend Shared ReadOnly CRYPT_KEY As String = ad.CryptKey
 
         'パス・ファイル

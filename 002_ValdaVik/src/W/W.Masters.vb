@@ -55,7 +55,7 @@ Namespace Global.W
                 Exit Sub
             End If
             Try
-                Using da As New System.Data.SqlClient.SqlDataAdapter(SQL_SELECT_ALL & ad.MST_RYOKIN & " WHERE " & ap.bfz() & " = @no", CN_STRING)
+                Using da As New System.Data.SqlClient.SqlDataAdapter(SQL_SELECT_ALL & ClsConst.MST_RYOKIN & " WHERE " & ap.bfz() & " = @no", CN_STRING)
                     da.SelectCommand.Parameters.AddWithValue("@no", CInt(ryokinNo))
                     Dim dt As New DataTable
                     da.Fill(dt)

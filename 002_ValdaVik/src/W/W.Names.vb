@@ -58,12 +58,12 @@ Namespace Global.W
         End Function
         Public ReadOnly Property cn As String
             Get
-                Return ad.W
+                Return ClsConst.CONN_STR_1
             End Get
         End Property
         Public ReadOnly Property MST_TABOO As String
             Get
-                Return ad.MST_TABOO
+                Return ClsConst.MST_TABOO
             End Get
         End Property
         Public Sub TextBoxEnter(sender As Object, e As System.EventArgs)
@@ -90,10 +90,10 @@ Namespace Global.W
         Public Sub ath(sender As Object, e As System.EventArgs)
             CommonModule.ath(sender, e)
         End Sub
-        ' メイン DB の接続文字列 (W.ad.W)
+        ' メイン DB の接続文字列 (W.ClsConst.CONN_STR_1)
         Public ReadOnly Property DB_ConnectString As String
             Get
-                Return ad.W
+                Return ClsConst.CONN_STR_1
             End Get
         End Property
         Public Sub SelectAllText_EnterClick(sender As Object, e As System.EventArgs)
@@ -102,20 +102,20 @@ Namespace Global.W
         Public Sub KeyPress_JanStexCheck(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
             CommonModule.KeyPress_JanStexCheck(sender, e)
         End Sub
-        ' メイン DB の接続文字列 (W.ad.W)
+        ' メイン DB の接続文字列 (W.ClsConst.CONN_STR_1)
         Public ReadOnly Property DB As String
             Get
-                Return ad.W
+                Return ClsConst.CONN_STR_1
             End Get
         End Property
         Public ReadOnly Property MST_BLOOD_EXAM_EVAL As String
             Get
-                Return ad.MST_BLOOD_EXAM_EVAL
+                Return ClsConst.MST_BLOOD_EXAM_EVAL
             End Get
         End Property
         Public ReadOnly Property MST_BLOOD_EXAM_FINDING As String
             Get
-                Return ad.MST_BLOOD_EXAM_FINDING
+                Return ClsConst.MST_BLOOD_EXAM_FINDING
             End Get
         End Property
         ' 患者テーブル (診療側、検査評価の既定値は PTID -9999 の行)

@@ -2,52 +2,13 @@
 '
 '                   定数登録クラス (ad)
 '
-'   ClsConst の定数をそのまま引き継ぎ、接続文字列などを加える
+'   ClsConst の定数をそのまま引き継ぎ、暗号化キーとリソースの値を加える
 '
 ' ******************************************************
 
 Namespace Global.W
 Partial Friend Class ad
     Inherits ClsConst
-
-#Region "接続文字列"
-
-    ''' <summary>
-    ''' メインデータベースへの接続文字列 (CONN_STR_1)
-    ''' </summary>
-    Friend Shared ReadOnly Property W As String
-        Get
-            Return CONN_STR_1
-        End Get
-    End Property
-
-    ''' <summary>
-    ''' メインデータベースへの接続文字列 (W と同じ)
-    ''' </summary>
-    Friend Shared ReadOnly Property g_W_ConnectionString As String
-        Get
-            Return CONN_STR_1
-        End Get
-    End Property
-
-    ''' <summary>
-    ''' システム (MST_SYSTEM) を読む接続文字列 (CONN_STR_2)
-    ''' </summary>
-    Friend Shared ReadOnly Property bal As String
-        Get
-            Return CONN_STR_2
-        End Get
-    End Property
-
-#End Region
-
-    Public Shared ReadOnly MST_PVNT_POSTPONE_REASON As String = ValdaVik.SystemName.MasterPrevantPostponeReason
-    Public Shared ReadOnly MST_PVNT_PRODUCT_MANUFACTURER As String = ValdaVik.SystemName.MasterPrevantProductManufacturer
-    Public Shared ReadOnly MST_PVNT_PRODUCT_NAME As String = ValdaVik.SystemName.MasterPrevantProductName
-
-    Public Const SELECT_ As String = "SELECT * FROM "
-    Public Const UPDATE_ As String = "UPDATE "
-    Public Const _SET As String = " SET "
 
     ''' <summary>
     ''' 暗号化キー
