@@ -32,7 +32,7 @@ Partial Class DialogBloodTitleAddEdit
         End Select
         ' Both Enter handlers run, in the order they are added.
         AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.CommonModule.ChangeControlBackColor_Enter)
-        AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.CommonModule.ath)
+        AddHandler Me.tbx_name.Enter, New System.EventHandler(AddressOf W.CommonModule.SelectAll)
         AddHandler Me.tbx_name.Leave, New System.EventHandler(AddressOf W.CommonModule.ChangeControlBackColor_Leave)
         AddHandler Me.tbx_name.KeyPress, New KeyPressEventHandler(AddressOf W.CommonModule.TextBoxByteSizeLimit)
         Me.tbx_name.ImeMode = ImeMode.Hiragana

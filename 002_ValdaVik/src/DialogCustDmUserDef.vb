@@ -39,7 +39,7 @@ Public Class DialogCustDmUserDef
     Private Sub Init_textBox(ByVal tbx As TextBox)
         ' Load runs once per form instance, so each handler is attached once per box.
         AddHandler tbx.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx.Enter, AddressOf W.CommonModule.ath
+        AddHandler tbx.Enter, AddressOf W.CommonModule.SelectAll
         AddHandler tbx.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
         AddHandler tbx.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx.ImeMode = Windows.Forms.ImeMode.Hiragana

@@ -96,28 +96,28 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 
 
 		AddHandler tbx_ps_no_suffix.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_ps_no_suffix.TextChanged, AddressOf ath
+		AddHandler tbx_ps_no_suffix.TextChanged, AddressOf SelectAll
 		AddHandler tbx_ps_no_suffix.Leave, AddressOf ChangeControlBackColor_Leave
 		' The suffix, JAN code, DB number and fee number accept digits only, with the IME off.
 		AddHandler tbx_ps_no_suffix.KeyPress, AddressOf InputControlNumeric
 		tbx_ps_no_suffix.ImeMode = ImeMode.Disable
 
 		AddHandler tbx_medicine_code.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_medicine_code.TextChanged, AddressOf ath
+		AddHandler tbx_medicine_code.TextChanged, AddressOf SelectAll
 		AddHandler tbx_medicine_code.Leave, AddressOf ChangeControlBackColor_Leave
-		AddHandler tbx_medicine_code.KeyPress, AddressOf ati
+		AddHandler tbx_medicine_code.KeyPress, AddressOf txt_KeyPress
 		tbx_medicine_code.ImeMode = ImeMode.Disable
 
 		AddHandler tbx_jan_code.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_jan_code.TextChanged, AddressOf ath
+		AddHandler tbx_jan_code.TextChanged, AddressOf SelectAll
 		AddHandler tbx_jan_code.Leave, AddressOf ChangeControlBackColor_Leave
 		AddHandler tbx_jan_code.KeyPress, AddressOf InputControlNumeric
 		tbx_jan_code.ImeMode = ImeMode.Disable
 
 		AddHandler tbx_medicine_name.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_medicine_name.TextChanged, AddressOf ath
+		AddHandler tbx_medicine_name.TextChanged, AddressOf SelectAll
 		AddHandler tbx_medicine_name.Leave, AddressOf ChangeControlBackColor_Leave
-		AddHandler tbx_medicine_name.KeyPress, AddressOf ati
+		AddHandler tbx_medicine_name.KeyPress, AddressOf txt_KeyPress
 		' The medicine name also gets a character check on TextChanged. Both handlers run on every
 		' change.
 		AddHandler tbx_medicine_name.TextChanged, AddressOf TextBoxTextChangedCheck	'文字チェック
@@ -125,43 +125,43 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 		tbx_medicine_name.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_medicine_type.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_medicine_type.TextChanged, AddressOf ath
+		AddHandler tbx_medicine_type.TextChanged, AddressOf SelectAll
 		AddHandler tbx_medicine_type.Leave, AddressOf ChangeControlBackColor_Leave
-		AddHandler tbx_medicine_type.KeyPress, AddressOf ati
+		AddHandler tbx_medicine_type.KeyPress, AddressOf txt_KeyPress
 		AddHandler tbx_medicine_type.TextChanged, AddressOf TextBoxTextChangedCheck	'文字チェック
 		tbx_medicine_type.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_efficacy_type.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_efficacy_type.TextChanged, AddressOf ath
+		AddHandler tbx_efficacy_type.TextChanged, AddressOf SelectAll
 		AddHandler tbx_efficacy_type.Leave, AddressOf ChangeControlBackColor_Leave
-		AddHandler tbx_efficacy_type.KeyPress, AddressOf ati
+		AddHandler tbx_efficacy_type.KeyPress, AddressOf txt_KeyPress
 		AddHandler tbx_efficacy_type.TextChanged, AddressOf TextBoxTextChangedCheck	'文字チェック
 		tbx_efficacy_type.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_method.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_method.TextChanged, AddressOf ath
+		AddHandler tbx_method.TextChanged, AddressOf SelectAll
 		AddHandler tbx_method.Leave, AddressOf ChangeControlBackColor_Leave
-		AddHandler tbx_method.KeyPress, AddressOf ati
+		AddHandler tbx_method.KeyPress, AddressOf txt_KeyPress
 		tbx_method.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_target.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_target.TextChanged, AddressOf ath
+		AddHandler tbx_target.TextChanged, AddressOf SelectAll
 		AddHandler tbx_target.Leave, AddressOf ChangeControlBackColor_Leave
-		AddHandler tbx_target.KeyPress, AddressOf ati
+		AddHandler tbx_target.KeyPress, AddressOf txt_KeyPress
 		tbx_target.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_efficacy.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_efficacy.TextChanged, AddressOf ath
+		AddHandler tbx_efficacy.TextChanged, AddressOf SelectAll
 		AddHandler tbx_efficacy.Leave, AddressOf ChangeControlBackColor_Leave
 		tbx_efficacy.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_admin_dose.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_admin_dose.TextChanged, AddressOf ath
+		AddHandler tbx_admin_dose.TextChanged, AddressOf SelectAll
 		AddHandler tbx_admin_dose.Leave, AddressOf ChangeControlBackColor_Leave
 		tbx_admin_dose.ImeMode = ImeMode.Hiragana
 
 		AddHandler tbx_db_no.Enter, AddressOf ChangeControlBackColor_Enter
-		AddHandler tbx_db_no.TextChanged, AddressOf ath
+		AddHandler tbx_db_no.TextChanged, AddressOf SelectAll
 		AddHandler tbx_db_no.Leave, AddressOf ChangeControlBackColor_Leave
 		AddHandler tbx_db_no.KeyPress, AddressOf InputControlNumeric
 		tbx_db_no.ImeMode = ImeMode.Disable

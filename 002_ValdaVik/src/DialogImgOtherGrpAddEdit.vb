@@ -55,9 +55,9 @@ Public Class DialogImgOtherGrpAddEdit
 
         ''その他情報
         AddHandler tbx_other.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx_other.Enter, AddressOf W.CommonModule.ath
+        AddHandler tbx_other.Enter, AddressOf W.CommonModule.SelectAll
         AddHandler tbx_other.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
-        AddHandler tbx_other.KeyPress, AddressOf W.CommonModule.ati
+        AddHandler tbx_other.KeyPress, AddressOf W.CommonModule.txt_KeyPress
         AddHandler tbx_other.TextChanged, AddressOf W.CommonModule.TextBoxTextChangedCheck
         tbx_other.ImeMode = ImeMode.Hiragana
     End Sub

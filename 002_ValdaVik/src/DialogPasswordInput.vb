@@ -18,7 +18,7 @@ Public Class DialogPasswordInput
         AddHandler tbx_input.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
         AddHandler tbx_input.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
         AddHandler tbx_input.KeyPress, AddressOf W.CommonModule.InputControlNumericAlphabet
-        W.CommonModule.ati(Me.tbx_input)
+        W.CommonModule.SetEventTxtSelectAll(Me.tbx_input)
         tbx_input.ImeMode = ImeMode.Disable
 
         Select Case m_mode

@@ -23,7 +23,7 @@ Public Class DialogPetBuildAddEdit
             tbx_name.Text = CStr(row_edit(CStr(W.ap.gsl())))
         End If
         AddHandler tbx_name.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx_name.Enter, AddressOf W.CommonModule.ath
+        AddHandler tbx_name.Enter, AddressOf W.CommonModule.SelectAll
         AddHandler tbx_name.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
         AddHandler tbx_name.KeyPress, AddressOf W.CommonModule.TextBoxByteSizeLimit
         tbx_name.ImeMode = ImeMode.Hiragana

@@ -24,7 +24,7 @@ Partial Class DialogRyokinCategoryEdit
         ''' エンターキーは TAB にする
         ''' </summary>
         Friend Shared Sub KeyPressOnlyTabPlus(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-            Global.W.CommonModule.ati(sender, e)
+            Global.W.CommonModule.txt_KeyPress(sender, e)
         End Sub
 
         ''' <summary>

@@ -64,8 +64,8 @@ Partial Public Class DialogRyokinCopyIns
         cbbx_ins_src.SelectedIndex = 0
 
         ' Both combo boxes share the same key handler, attached once per load.
-        AddHandler cbbx_ins_src.KeyPress, AddressOf W.CommonModule.ati
-        AddHandler cbbx_ins_dest.KeyPress, AddressOf W.CommonModule.ati
+        AddHandler cbbx_ins_src.KeyPress, AddressOf W.CommonModule.txt_KeyPress
+        AddHandler cbbx_ins_dest.KeyPress, AddressOf W.CommonModule.txt_KeyPress
     End Sub
 
     '**************************************************************************

@@ -331,8 +331,8 @@ Partial Public Class DialogRyokinFile
     ''' <returns>True=問題無し、False=NG</returns>
     Private Function importFile_validateCsvName(ByVal value As String, ByRef errorMsg As String, ByVal row As Integer, ByVal colName As String) As Boolean
 
-        ' Blank names pass; only the length as measured by atj is limited, to 60.
-        If Global.W.CommonModule.atj(value) > 60 Then
+        ' Blank names pass; only the length as measured by GetLenBByTextBox is limited, to 60.
+        If Global.W.CommonModule.GetLenBByTextBox(value) > 60 Then
             errorMsg = ap.brn & colName & ap.brr & colName & ap.ezb & row + 1 & ap.brp & colName & ap.bow & value
             Return False
         End If

@@ -28,12 +28,12 @@ Public Class DialogSpecEtcTax
 
         'イベントセット
         'Enterにて背景変更
-        AddHandler Me.cbbx_taxtype.KeyPress, AddressOf W.CommonModule.ati
+        AddHandler Me.cbbx_taxtype.KeyPress, AddressOf W.CommonModule.txt_KeyPress
         AddHandler Me.tbx_tax_rate.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
         AddHandler Me.tbx_tax_rate.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
         AddHandler Me.tbx_tax_rate.KeyPress, AddressOf W.CommonModule.InputControlNumeric
 
-        W.CommonModule.ati(Me.tbx_tax_rate)
+        W.CommonModule.SetEventTxtSelectAll(Me.tbx_tax_rate)
 
         'IMEを無効に
         Me.tbx_tax_rate.ImeMode = Windows.Forms.ImeMode.Disable

@@ -18,9 +18,9 @@ Public Class DialogSpecPrtRcptProvisoAddEdit
     ''' </summary>
     Private Sub DialogProviso_Shown(sender As Object, e As EventArgs) Handles Me.Load
         AddHandler tbx_proviso.Enter, AddressOf Global.W.CommonModule.ChangeControlBackColor_Enter
-        AddHandler tbx_proviso.Enter, AddressOf Global.W.CommonModule.ath
+        AddHandler tbx_proviso.Enter, AddressOf Global.W.CommonModule.SelectAll
         AddHandler tbx_proviso.Leave, AddressOf Global.W.CommonModule.ChangeControlBackColor_Leave
-        AddHandler tbx_proviso.KeyPress, AddressOf Global.W.CommonModule.ati
+        AddHandler tbx_proviso.KeyPress, AddressOf Global.W.CommonModule.txt_KeyPress
         AddHandler tbx_proviso.TextChanged, AddressOf Global.W.CommonModule.TextBoxTextChangedCheck
         tbx_proviso.ImeMode = ImeMode.Hiragana
         If row_edit Is Nothing Then

@@ -27,7 +27,7 @@ Partial Class DialogSpecPrtStyle
     ''' 入力チェック: エンターキーで次のコントロールへ
     ''' </summary>
     Private Sub CheckInputStr(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        W.CommonModule.ati(sender, e)
+        W.CommonModule.txt_KeyPress(sender, e)
     End Sub
 
     ''' <summary>

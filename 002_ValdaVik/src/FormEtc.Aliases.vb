@@ -6,10 +6,10 @@ Partial Class FormEtc
         Friend NotInheritable Class FormConfig
             Inherits Global.W.CommonModule
             ''' <summary>
-            ''' マスタ更新後の再読込 (ati と同じ)
+            ''' マスタ更新後の再読込 (DeleteMstFile と同じ)
             ''' </summary>
             Friend Shared Sub AddTxGoDgv(ByVal tblname As String)
-                ati(tblname)
+                DeleteMstFile(tblname)
             End Sub
         End Class
         Friend NotInheritable Class ScrTxGoDgv

@@ -56,7 +56,7 @@ Partial Public Class FormKensaItems
                 Global.W.CommonModule.EventChangedData(ex.Message)
             End Try
         End Using
-        Global.W.CommonModule.ati(table)
+        Global.W.CommonModule.DeleteMstFile(table)
     End Sub
 
     ''' <summary>

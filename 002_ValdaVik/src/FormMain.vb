@@ -32,7 +32,7 @@ Partial Public Class FormMain
         Else
             lbl_is_exist_ryokin.Text = ""
         End If
-        lbl_security_pw_state.Text = Global.W.CommonModule.f()
+        lbl_security_pw_state.Text = Global.W.CommonModule.GetConvPw()
     End Sub
 
     ''' <summary>
@@ -87,11 +87,11 @@ Partial Public Class FormMain
     ''' 医療機関
     ''' </summary>
     Private Sub btn_Master1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clinic_data.Click
-        ' The ati call and the notice run only when the dialog returns OK. Cancel leaves
+        ' The DeleteMstFile call and the notice run only when the dialog returns OK. Cancel leaves
         ' everything as it was.
         If (New FormClinicData).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' 医療機関マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ClsConst.MST_CLINIC)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_CLINIC)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eiy, Me)
@@ -104,7 +104,7 @@ Partial Public Class FormMain
     Private Sub btn_Master2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clinic_vet_staff.Click
         If (New FormVetStaff).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' 獣医師マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ClsConst.MST_STAFF)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_STAFF)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eix, Me)
@@ -135,11 +135,11 @@ Partial Public Class FormMain
     Private Sub btn_Pet1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pet_kind.Click
         If (New FormPetKind).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '動物マスタ更新による更新削除
-            Global.W.CommonModule.ati(ClsConst.MST_PET_KIND)
-            Global.W.CommonModule.ati(ClsConst.MST_PET_BREED)
-            Global.W.CommonModule.ati(ClsConst.MST_PET_HAIR_COLOR)
-            Global.W.CommonModule.ati(ClsConst.MST_PET_CHARACTER)
-            Global.W.CommonModule.ati(ClsConst.MST_PET_BUILD)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_KIND)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_BREED)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_HAIR_COLOR)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_CHARACTER)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_BUILD)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eiv, Me)
@@ -152,9 +152,9 @@ Partial Public Class FormMain
     Private Sub btn_Pet2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pet_etc.Click
         If (New FormPetCommon).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '食種、飼料、好物
-            Global.W.CommonModule.ati(ClsConst.MST_PET_DIETARY)
-            Global.W.CommonModule.ati(ClsConst.MST_PET_FEEDLOT)
-            Global.W.CommonModule.ati(ClsConst.MST_PET_LIKEFOOD)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_DIETARY)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_FEEDLOT)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PET_LIKEFOOD)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eiu, Me)
@@ -337,9 +337,9 @@ Partial Public Class FormMain
     Private Sub btn_KenshaKekka2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_blood_eval.Click
         If (New FormBloodEval).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '血液検査評価マスタの更新に伴う削除処理
-            Global.W.CommonModule.ati(ClsConst.MST_BLOOD_EXAM_EVAL)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_BLOOD_EXAM_EVAL)
             '血液検査所見マスタの更新に伴う削除処理
-            Global.W.CommonModule.ati(ClsConst.MST_BLOOD_EXAM_FINDING)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_BLOOD_EXAM_FINDING)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eio, Me)
@@ -354,7 +354,7 @@ Partial Public Class FormMain
     Private Sub btn_KenshaKekka3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_blood_prtsetting.Click
         If (New FormBloodPrtSetting).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ClsConst.MST_PRT_SETTING)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PRT_SETTING)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.ein, Me)
@@ -379,7 +379,7 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_label.Click
         If (New FormDmLabel).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '機能別の印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ClsConst.MST_PRT_POS)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PRT_POS)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eil, Me)
@@ -392,9 +392,9 @@ Partial Public Class FormMain
     Private Sub btn_RenrakuKokuchi3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dm_postcard.Click
         If (New FormDmPostCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ClsConst.MST_PRT_SETTING)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PRT_SETTING)
             '機能別の印刷位置設定マスタの更新に伴う更新処理
-            Global.W.CommonModule.ati(ClsConst.MST_PRT_POS)
+            Global.W.CommonModule.DeleteMstFile(ClsConst.MST_PRT_POS)
 
             ' メッセージ
             Global.W.CommonModule.ShowNotice(ap.eik, Me)
@@ -487,7 +487,7 @@ Partial Public Class FormMain
         End If
 
         '「カードプリンタの選択」の登録情報 チェック
-        Dim card_prt_name As String = Global.W.CommonModule.r
+        Dim card_prt_name As String = Global.W.CommonModule.CardPrinterName
         If (card_prt_name = "") Then
 
             MessageBox.Show(ap.eic, ap.eid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -503,10 +503,10 @@ Partial Public Class FormMain
             Exit Sub
         End If
 
-        ' The two ati calls run only on OK, and ad.f is handled before ad.r.
+        ' The two DeleteMstFile calls run only on OK, and ad.f is handled before ad.r.
         If (New FormRewriteCard).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Global.W.CommonModule.ati(ad.f)
-            Global.W.CommonModule.ati(ad.r)
+            Global.W.CommonModule.DeleteMstFile(ad.f)
+            Global.W.CommonModule.DeleteMstFile(ad.r)
 
             Global.W.CommonModule.ShowNotice(ap.eie, Me)
         End If

@@ -21,9 +21,9 @@ Public Class FormMoviePath
             Me.tbx_movie_path.Text = If(IsDBNull(dt.Rows(0).Item(ap.MOVIE_PATH)), "", CStr(dt.Rows(0).Item(ap.MOVIE_PATH)))
         End Using
         AddHandler tbx_movie_path.Enter, AddressOf W.ChangeControlBackColor_Enter
-        AddHandler tbx_movie_path.Enter, AddressOf W.ath
+        AddHandler tbx_movie_path.Enter, AddressOf W.CommonModule.SelectAll
         AddHandler tbx_movie_path.Leave, AddressOf W.ChangeControlBackColor_Leave
-        AddHandler tbx_movie_path.KeyPress, AddressOf W.ati
+        AddHandler tbx_movie_path.KeyPress, AddressOf W.CommonModule.txt_KeyPress
         Me.tbx_movie_path.ImeMode = ImeMode.Off
     End Sub
 

@@ -18,9 +18,9 @@ Public Class FormPvntKyoken
 
         ' A modally shown dialog is not disposed on close, so Using releases it.
         Using frm As New DialogPvntKyoken
-            ' Only OK reaches ati and ShowNotice.
+            ' Only OK reaches DeleteMstFile and ShowNotice.
             If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                Call ati(ClsConst.MST_PVNT_HEALTH_CENTER)
+                Call DeleteMstFile(ClsConst.MST_PVNT_HEALTH_CENTER)
                 Call ShowNotice(ap.gmi, Me)
             End If
         End Using
@@ -30,7 +30,7 @@ Public Class FormPvntKyoken
 
         Using frm As New DialogPvntKyokenPostpone
             If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                Call ati(ClsConst.MST_PVNT_POSTPONE_REASON)
+                Call DeleteMstFile(ClsConst.MST_PVNT_POSTPONE_REASON)
                 Call ShowNotice(ap.gmh, Me)
             End If
         End Using
@@ -40,7 +40,7 @@ Public Class FormPvntKyoken
 
         Using frm As New DialogPvntKyokenProductName
             If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                Call ati(ClsConst.MST_PVNT_PRODUCT_NAME)
+                Call DeleteMstFile(ClsConst.MST_PVNT_PRODUCT_NAME)
                 Call ShowNotice(ap.gmg, Me)
             End If
         End Using
@@ -50,7 +50,7 @@ Public Class FormPvntKyoken
 
         Using frm As New DialogPvntKyokenManufacturer
             If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                Call ati(ClsConst.MST_PVNT_PRODUCT_MANUFACTURER)
+                Call DeleteMstFile(ClsConst.MST_PVNT_PRODUCT_MANUFACTURER)
                 Call ShowNotice(ap.gmf, Me)
             End If
         End Using

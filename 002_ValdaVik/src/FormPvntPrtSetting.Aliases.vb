@@ -16,7 +16,7 @@ Partial Public Class FormPvntPrtSetting
         ''' 保存したマスタの読み込みし直し
         ''' </summary>
         Friend Shared Sub buildBunshoXmls(tblname As String)
-            W.CommonModule.ati(tblname)
+            W.CommonModule.DeleteMstFile(tblname)
         End Sub
     End Class
 

@@ -19,10 +19,10 @@ Public Class FormPvntVaccine
         If (New DialogPvntAntibodyExam).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' Runs only when the dialog returns OK; a cancelled entry refreshes nothing and shows
             ' no notice.
-            W.CommonModule.ati(W.ad.ce)
-            W.CommonModule.ati(W.ad.a)
-            W.CommonModule.ati(W.ad.F)
-            W.CommonModule.ati(W.ad.s)
+            W.CommonModule.DeleteMstFile(W.ad.ce)
+            W.CommonModule.DeleteMstFile(W.ad.a)
+            W.CommonModule.DeleteMstFile(W.ad.F)
+            W.CommonModule.DeleteMstFile(W.ad.s)
 
             W.CommonModule.ShowNotice(W.ap.fwa(), Me)
         End If

@@ -15,8 +15,8 @@ Public Class FormSpecPrtSetting
     Private Sub btn_prt_setting_Click(sender As Object, e As EventArgs) Handles btn_prt_setting.Click
         ' Only OK flags changes, and both print settings and print positions are flagged together.
         If (New DialogSpecPrtStyle).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            CommonModule.ati(ClsConst.MST_PRT_SETTING)
-            CommonModule.ati(ClsConst.MST_PRT_POS)
+            CommonModule.DeleteMstFile(ClsConst.MST_PRT_SETTING)
+            CommonModule.DeleteMstFile(ClsConst.MST_PRT_POS)
             CommonModule.ShowNotice(C_MSG_NO.SAVED, Me)
         End If
 

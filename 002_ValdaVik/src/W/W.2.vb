@@ -105,16 +105,9 @@ Namespace Global.W
 #End Region
 
         ''' <summary>
-        ''' セキュリティパスワードの設定状態を表示用に返す
-        ''' </summary>
-        Friend Shared Function f() As String
-            Return GetConvPw()
-        End Function
-
-        ''' <summary>
         ''' 「カードプリンタの選択」で登録されたプリンタ名
         ''' </summary>
-        Friend Shared ReadOnly Property r As String
+        Friend Shared ReadOnly Property CardPrinterName As String
             Get
                 Return GetRegValue(CStr(ap.ehy), REG_NAME_CARD_PRINTER, "")
             End Get
@@ -124,7 +117,7 @@ Namespace Global.W
         ''' マスタを更新した後、そのテーブルのマスタファイルを削除して読み直させる
         ''' </summary>
         ''' <param name="tblname">更新したテーブル</param>
-        Friend Shared Sub ati(tblname As String)
+        Friend Shared Sub DeleteMstFile(tblname As String)
             DeleteFile(PATH_SYS & tblname & MST_FILE_EXT)
         End Sub
 

@@ -5,13 +5,6 @@ Namespace Global.W
     Partial Friend Class CommonModule
 
         ''' <summary>
-        ''' 文字列のバイト数 (Shift_JIS)
-        ''' </summary>
-        Friend Shared Function atj(str As String) As Integer
-            Return GetLenBByTextBox(str)
-        End Function
-
-        ''' <summary>
         ''' エクセルの日付 (シリアル値または日付文字列) を書式の文字列にする。mark を含む値や日付でない値はそのまま返す
         ''' </summary>
         Friend Shared Function FormatExcelToDate(text As String, format As String, mark As String) As String

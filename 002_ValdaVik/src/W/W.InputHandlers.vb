@@ -93,20 +93,6 @@ Namespace Global.W
         End Sub
 
         ''' <summary>
-        ''' テキストボックスにフォーカス取得時の全選択を設定する
-        ''' </summary>
-        Friend Shared Sub ati(c As System.Windows.Forms.TextBox)
-            SetEventTxtSelectAll(c)
-        End Sub
-
-        ''' <summary>
-        ''' テキストボックスの全選択 (フォーカス取得)
-        ''' </summary>
-        Friend Shared Sub ath(sender As Object, e As EventArgs)
-            txt_SelectAllEnter(sender, e)
-        End Sub
-
-        ''' <summary>
         ''' テキストボックスの全選択 (フォーカス取得)
         ''' </summary>
         Friend Shared Sub SelectAll(sender As Object, e As EventArgs)
@@ -252,13 +238,6 @@ Namespace Global.W
             If TypeOf sender Is System.Windows.Forms.TextBox Then
                 TextBoxByteSizeLimit(sender, e)
             End If
-        End Sub
-
-        ''' <summary>
-        ''' Enterキーが押されたらTABにする
-        ''' </summary>
-        Friend Shared Sub ati(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            txt_KeyPress(sender, e)
         End Sub
 
         ''' <summary>

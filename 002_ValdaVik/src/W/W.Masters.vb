@@ -4,31 +4,24 @@ Namespace Global.W
     Partial Friend Class CommonModule
 
         ''' <summary>
-        ''' マスタ更新後の再読込 (ati と同じ)
+        ''' マスタ更新後の再読込 (DeleteMstFile と同じ)
         ''' </summary>
         Friend Shared Sub Refreshad(tblname As String)
-            ati(tblname)
+            DeleteMstFile(tblname)
         End Sub
 
         ''' <summary>
-        ''' マスタを更新した後の読み直し (ati と同じ)
+        ''' マスタを更新した後の読み直し (DeleteMstFile と同じ)
         ''' </summary>
         Friend Shared Sub ReLoadTables(tblname As String)
-            ati(tblname)
+            DeleteMstFile(tblname)
         End Sub
 
         ''' <summary>
-        ''' マスタを更新した後の読み直し (ati と同じ)
-        ''' </summary>
-        Friend Shared Sub DeleteMstFile(tblname As String)
-            ati(tblname)
-        End Sub
-
-        ''' <summary>
-        ''' マスタを更新した後の読み直し (ati と同じ)
+        ''' マスタを更新した後の読み直し (DeleteMstFile と同じ)
         ''' </summary>
         Friend Shared Sub OverWriteMst(tblname As String)
-            ati(tblname)
+            DeleteMstFile(tblname)
         End Sub
 
         ''' <summary>

@@ -32,9 +32,6 @@ Namespace Global.W
         Public Sub SelectNearRow(idx As Integer, c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
             CommonModule.SelectNearRow(idx, c1fg)
         End Sub
-        Public Sub ati(tblname As String)
-            CommonModule.ati(tblname)
-        End Sub
         Public Function GetRegValue_System(valueName As String, defaultValue As String) As String
             Return CommonModule.GetRegValue_System(valueName, defaultValue)
         End Function
@@ -46,9 +43,6 @@ Namespace Global.W
         End Function
         Public Sub TextBoxByteSizeLimit(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
             CommonModule.TextBoxByteSizeLimit(sender, e)
-        End Sub
-        Public Sub ati(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            CommonModule.ati(sender, e)
         End Sub
         Public Function 不發出聲音作業完成並顯示要顯示的訊息視窗(ByVal text As String) As System.Windows.Forms.DialogResult
             Return CommonModule.不發出聲音作業完成並顯示要顯示的訊息視窗(text)
@@ -86,9 +80,6 @@ Namespace Global.W
         End Sub
         Public Sub ReLoadTables(tblname As String)
             CommonModule.ReLoadTables(tblname)
-        End Sub
-        Public Sub ath(sender As Object, e As System.EventArgs)
-            CommonModule.ath(sender, e)
         End Sub
         ' メイン DB の接続文字列 (W.ClsConst.CONN_STR_1)
         Public ReadOnly Property DB_ConnectString As String
