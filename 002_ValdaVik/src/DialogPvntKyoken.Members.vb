@@ -1,4 +1,4 @@
-' DialogPvntKyoken: the SQL, column names and texts it uses, the connection, W.W's helpers and
+' DialogPvntKyoken: the SQL, column names and texts it uses, the connection, W.CommonModule's helpers and
 ' the SQL that writes the rabies list back (values as parameters).
 Imports System.Text
 
@@ -39,16 +39,16 @@ Partial Public Class DialogPvntKyoken
     ''' </summary>
     Private Shared ReadOnly Property W_DB_CONNECT_STR As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 
     ''' <summary>
-    ''' 共通処理 (W.W) の別名
+    ''' 共通処理 (W.CommonModule) の別名
     ''' </summary>
     Private NotInheritable Class ALTALIO7系共通関数
         Friend Shared Sub EraseNotice()
-            W.W.EraseNotice()
+            W.CommonModule.EraseNotice()
         End Sub
     End Class
 

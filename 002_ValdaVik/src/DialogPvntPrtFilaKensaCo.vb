@@ -12,7 +12,7 @@ Public Class DialogPvntPrtFilaKensaCo
     Private Sub DialogPvntPrtFilaKensa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '①データ取得
-        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ad.MST_PVNT_PRT_FILA_KENSA_CO, ad.W)
+        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO, ClsConst.CONN_STR_1)
         Try
             sda.Fill(result_DataTable)
         Finally
@@ -23,10 +23,10 @@ Public Class DialogPvntPrtFilaKensaCo
         'VBの場合はC1FlexGridの型が合わないため、ここで再設定を行う
 
         Dim c1fg_fila_kensa_co_tmp As C1.Win.C1FlexGrid.C1FlexGrid = c1fg_fila_kensa_co
-        W.W.SetC1FlexGridBase(c1fg_fila_kensa_co_tmp)
+        W.CommonModule.SetC1FlexGridBase(c1fg_fila_kensa_co_tmp)
         c1fg_fila_kensa_co = c1fg_fila_kensa_co_tmp
 
-        W.W.SetC1RowGlyph(c1fg_fila_kensa_co)
+        W.CommonModule.SetC1RowGlyph(c1fg_fila_kensa_co)
         c1fg_fila_kensa_co.Rows(0).Height = 20
         ' This is set before DisplayGrid so that the data rows it adds take this height.
         c1fg_fila_kensa_co.Rows.DefaultSize = 50
@@ -48,7 +48,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub DialogFilaKensaCo_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '①確認メッセージ
         If MessageBox.Show(ap.jfs, ap.bck, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -66,7 +66,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub DialogFilaKensaCo_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' Confirmation is asked only once something has changed.
         If frm_edited = False _
@@ -104,7 +104,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub btn_add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         'ダイアログを開く
 
@@ -115,7 +115,7 @@ Public Class DialogPvntPrtFilaKensaCo
             ' The new item is expected to sort last.
             c1fg_fila_kensa_co.Row = c1fg_fila_kensa_co.Rows.Count - 1
 
-            W.W.ShowNotice(ap.bfa, Me)
+            W.CommonModule.ShowNotice(ap.bfa, Me)
 
             frm_edited = True
 
@@ -125,7 +125,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub btn_edit_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         'ダイアログを開く
         If c1fg_fila_kensa_co.Row < c1fg_fila_kensa_co.Rows.Fixed Then
@@ -144,7 +144,7 @@ Public Class DialogPvntPrtFilaKensaCo
             ' changed.
             c1fg_fila_kensa_co.Row = c1fg_fila_kensa_co.FindRow(result_Row(ap.ixx), c1fg_fila_kensa_co.Rows.Fixed, c1fg_fila_kensa_co.Cols(ap.ixx).Index, True)
 
-            W.W.ShowNotice(ap.bez, Me)
+            W.CommonModule.ShowNotice(ap.bez, Me)
 
             frm_edited = True
 
@@ -154,7 +154,7 @@ Public Class DialogPvntPrtFilaKensaCo
 
     Private Sub btn_delete_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_delete_item.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_fila_kensa_co
 
@@ -189,9 +189,9 @@ Public Class DialogPvntPrtFilaKensaCo
                 ' nearby row.
                 Dim tmp_row As Integer = .Row
                 DisplayGrid()
-                W.W.SelectNearRow(tmp_row, c1fg_fila_kensa_co)
+                W.CommonModule.SelectNearRow(tmp_row, c1fg_fila_kensa_co)
 
-                W.W.ShowNotice(ap.bes & work_name & ap.bew, Me)
+                W.CommonModule.ShowNotice(ap.bes & work_name & ap.bew, Me)
 
                 frm_edited = True
 
@@ -250,7 +250,7 @@ Public Class DialogPvntPrtFilaKensaCo
         MakeInsertOrDeleteDataList(update_lineno_array, delete_lineno_array)
 
         '①データベース接続オープン
-        Dim con As New SqlConnection(ad.W)
+        Dim con As New SqlConnection(ClsConst.CONN_STR_1)
         Try
 
             Dim cmd As SqlCommand = con.CreateCommand
@@ -310,7 +310,7 @@ Public Class DialogPvntPrtFilaKensaCo
         ByRef delete_lineno_array As System.Collections.Generic.List(Of Integer))
 
         '必要な投入データの抽出
-        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ad.MST_PVNT_PRT_FILA_KENSA_CO, ad.W)
+        Dim sda As New System.Data.SqlClient.SqlDataAdapter(ap.bcw & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO, ClsConst.CONN_STR_1)
         Dim get_table As New DataTable
         Try
             ' The master is read again at save time, so the comparison is made against the current
@@ -349,7 +349,7 @@ Public Class DialogPvntPrtFilaKensaCo
             Dim work_name As String = CType(row(ap.egy), String)
             Dim disp_no As Integer = CType(row(ap.ixx), Integer)
 
-            sql.Append(ap.bcn & ad.MST_PVNT_PRT_FILA_KENSA_CO)                                                          'テーブル更新（update文)
+            sql.Append(ap.bcn & ClsConst.MST_PVNT_PRT_FILA_KENSA_CO)                                                          'テーブル更新（update文)
             sql.Append(ap.jfh)                                                                                          'セット移行
             sql.Append(ap.jfi)                                                                                          '品番
             sql.Append(ap.jfj)                                                                                          '作業名

@@ -8,7 +8,7 @@ Partial Public Class DialogPvntVaccine
 #Region "定数"
 
     'SQL
-    Private Const SQL_SELECT_ALL_FROM As String = W.W.SQL_SELECT_ALL
+    Private Const SQL_SELECT_ALL_FROM As String = W.CommonModule.SQL_SELECT_ALL
     Private Const SQL_INSERT_INTO As String = "INSERT INTO "
     Private Const SQL_VALUES As String = ") VALUES ("
     Private Const SQL_COMMA As String = ", "
@@ -98,7 +98,7 @@ Partial Public Class DialogPvntVaccine
     ''' </summary>
     Private Shared ReadOnly Property ConnectionString As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 

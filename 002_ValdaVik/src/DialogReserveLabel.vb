@@ -29,15 +29,15 @@ Partial Public Class DialogReserveLabel
         '**********************************************
         Using da_reserve_label As New System.Data.SqlClient.SqlDataAdapter( _
                            "SELECT *" + _
-                           " FROM " + W.ad.MST_RESERVE_LABEL + _
+                           " FROM " + W.ClsConst.MST_RESERVE_LABEL + _
                            " ORDER BY kubun, no",
-                           W.ad.W)
+                           W.ClsConst.CONN_STR_1)
             da_reserve_label.Fill(dt_Reserve) '読込み
         End Using
 
         '一覧設定
-        W.W.SetC1FlexGridBase(c1fg_rsvlbl)
-        W.W.SetC1RowGlyph(c1fg_rsvlbl)
+        W.CommonModule.SetC1FlexGridBase(c1fg_rsvlbl)
+        W.CommonModule.SetC1RowGlyph(c1fg_rsvlbl)
 
         c1fg_rsvlbl_Show()
     End Sub
@@ -45,7 +45,7 @@ Partial Public Class DialogReserveLabel
 
 #Region "OKボタン"
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         ' The default button is No, so pressing Enter does not save.
         If MessageBox.Show("現在の設定で保存を行います。よろしいですか？", "保存処理", MessageBoxButtons.YesNo,
                             MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -60,7 +60,7 @@ Partial Public Class DialogReserveLabel
 
 #Region "キャンセルボタン"
     Private Sub btn_cancel_Click(sender As Object, e As EventArgs) Handles btn_cancel.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
         ' A drag reorder does not set this flag, so only add, edit or delete trigger the prompt.
         If is_change_reserve Then
             If MessageBox.Show("保存されていない変更があります。よろしいですか？", "キャンセル処理", MessageBoxButtons.YesNo, _
@@ -104,7 +104,7 @@ Partial Public Class DialogReserveLabel
 
         If New DialogReserveLabelAddEdit(dt_Reserve, Nothing).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-            W.W.ShowNotice("予約ラベルを追加しました。", Me)
+            W.CommonModule.ShowNotice("予約ラベルを追加しました。", Me)
 
             c1fg_rsvlbl_Show()
             c1fg_rsvlbl.Row = c1fg_rsvlbl.Rows.Count - 1
@@ -127,7 +127,7 @@ Partial Public Class DialogReserveLabel
 
             If New DialogReserveLabelAddEdit(dt_Reserve, dr_rsvlbl).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-                W.W.ShowNotice("予約ラベルを編集しました。", Me)
+                W.CommonModule.ShowNotice("予約ラベルを編集しました。", Me)
 
                 ' The grid is rebuilt below, so the row index is restored rather than the label
                 ' itself.
@@ -147,7 +147,7 @@ Partial Public Class DialogReserveLabel
 
 #Region "予約ラベルマスタ 削除ボタンクリック"
     Private Sub btn_rsvlbl_delete_Click(sender As Object, e As EventArgs) Handles btn_rsvlbl_delete.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         With c1fg_rsvlbl
 
@@ -181,9 +181,9 @@ Partial Public Class DialogReserveLabel
 
                 c1fg_rsvlbl_Show()
 
-                W.W.SelectNearRow(now_row, c1fg_rsvlbl)
+                W.CommonModule.SelectNearRow(now_row, c1fg_rsvlbl)
 
-                W.W.ShowNotice("「" + rsvlbl_name + "」を削除しました。", Me)
+                W.CommonModule.ShowNotice("「" + rsvlbl_name + "」を削除しました。", Me)
 
                 is_change_reserve = True
 
@@ -233,7 +233,7 @@ Partial Public Class DialogReserveLabel
     Private Function master_reserve_label_Update() As Boolean
 
         master_reserve_label_Update = False
-        Using sqlConnection1 As New SqlClient.SqlConnection(W.ad.W)
+        Using sqlConnection1 As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
             Dim cmd As SqlClient.SqlCommand = sqlConnection1.CreateCommand
 
             sqlConnection1.Open()
@@ -242,7 +242,7 @@ Partial Public Class DialogReserveLabel
             cmd.Transaction = sqlConnection1.BeginTransaction
             Try
                 'マスタ削除
-                cmd.CommandText = "DELETE " + W.ad.MST_RESERVE_LABEL
+                cmd.CommandText = "DELETE " + W.ClsConst.MST_RESERVE_LABEL
                 ' With no WHERE clause this empties the whole table; it is rebuilt entirely from
                 ' dt_Reserve.
                 cmd.ExecuteNonQuery()
@@ -251,7 +251,7 @@ Partial Public Class DialogReserveLabel
                 Dim sql_reserve As New StringBuilder
                 ' Every save writes this fixed row (no 0, empty name, cl_no 0, sort_no 0) in
                 ' addition to the labels in dt_Reserve.
-                sql_reserve.Append("INSERT INTO " + W.ad.MST_RESERVE_LABEL)
+                sql_reserve.Append("INSERT INTO " + W.ClsConst.MST_RESERVE_LABEL)
                 sql_reserve.Append(" (no")
                 sql_reserve.Append(", name")
                 sql_reserve.Append(", cl_no")
@@ -297,7 +297,7 @@ Partial Public Class DialogReserveLabel
             Dim reserve_name As String = CStr(mst_row("name"))
             Dim cl_no As Integer = CInt(mst_row("cl_no"))
             Dim sort_no As Integer = CInt(mst_row("sort_no"))
-            LogStr.Append("INSERT INTO " + W.ad.MST_RESERVE_LABEL)
+            LogStr.Append("INSERT INTO " + W.ClsConst.MST_RESERVE_LABEL)
             LogStr.Append(" (no")
             LogStr.Append(", name")
             LogStr.Append(", cl_no")

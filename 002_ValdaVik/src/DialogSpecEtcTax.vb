@@ -28,18 +28,18 @@ Public Class DialogSpecEtcTax
 
         'イベントセット
         'Enterにて背景変更
-        AddHandler Me.cbbx_taxtype.KeyPress, AddressOf W.W.ati
-        AddHandler Me.tbx_tax_rate.Enter, AddressOf W.W.ChangeControlBackColor_Enter
-        AddHandler Me.tbx_tax_rate.Leave, AddressOf W.W.ChangeControlBackColor_Leave
-        AddHandler Me.tbx_tax_rate.KeyPress, AddressOf W.W.InputControlNumeric
+        AddHandler Me.cbbx_taxtype.KeyPress, AddressOf W.CommonModule.txt_KeyPress
+        AddHandler Me.tbx_tax_rate.Enter, AddressOf W.CommonModule.ChangeControlBackColor_Enter
+        AddHandler Me.tbx_tax_rate.Leave, AddressOf W.CommonModule.ChangeControlBackColor_Leave
+        AddHandler Me.tbx_tax_rate.KeyPress, AddressOf W.CommonModule.InputControlNumeric
 
-        W.W.ati(Me.tbx_tax_rate)
+        W.CommonModule.SetEventTxtSelectAll(Me.tbx_tax_rate)
 
         'IMEを無効に
         Me.tbx_tax_rate.ImeMode = Windows.Forms.ImeMode.Disable
 
         'テーブル名・列名セット
-        Dim table_name As String = W.ad.MST_SPEC_ACCNT_SETTING
+        Dim table_name As String = W.ClsConst.MST_SPEC_ACCNT_SETTING
         ' Column order: tax type, tax rate, added-tax rounding, display type, included-tax
         ' rounding, matching the five reads below.
         Dim column_name As String = CStr(W.ap.iph())
@@ -49,7 +49,7 @@ Public Class DialogSpecEtcTax
         Dim column_name5 As String = CStr(W.ap.ipl())
 
         'データ取得
-        Using ad As New SqlDataAdapter(CStr(W.ap.bcw()) + table_name, W.ad.W)
+        Using ad As New SqlDataAdapter(CStr(W.ap.bcw()) + table_name, W.ClsConst.CONN_STR_1)
             ' Fill appends to the existing table, and only row 0 is read below, so the settings
             ' table must hold at least one row or Rows(0) throws.
             ad.Fill(Me.dt)
@@ -123,7 +123,7 @@ Public Class DialogSpecEtcTax
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
         'キー操作初期化
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         '実行確認
         If MessageBox.Show(CStr(W.ap.ipa()), CStr(W.ap.bck()), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -172,11 +172,11 @@ Public Class DialogSpecEtcTax
             ' stored values.
             Dim spec_ex_round As Integer = CInt(Me.cbbx_intax_round.SelectedIndex)
 
-            Using con As New SqlConnection(W.ad.W)
+            Using con As New SqlConnection(W.ClsConst.CONN_STR_1)
                 con.Open()
                 Dim command As SqlCommand = con.CreateCommand
                 Dim sql As String
-                sql = CStr(W.ap.bgc()) + W.ad.MST_SPEC_ACCNT_SETTING + CStr(W.ap.dwy())
+                sql = CStr(W.ap.bgc()) + W.ClsConst.MST_SPEC_ACCNT_SETTING + CStr(W.ap.dwy())
                 sql += CStr(W.ap.ipb()) + CStr(If(intax_outtax, W.ap.bhs(), W.ap.bhr()))
                 sql += CStr(W.ap.ipc()) + CStr(tax_rate)
                 sql += CStr(W.ap.ipd()) + tax_type + CStr(W.ap.bcr())

@@ -19,10 +19,10 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles Me.Load
-        Call W.W.SetC1FlexGridBase(c1fg_cate_mid)
-        Call W.W.SetC1RowGlyph(c1fg_cate_mid)
-        Call W.W.SetC1FlexGridBase(c1fg_med_term)
-        Call W.W.SetC1RowGlyph(c1fg_med_term)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_cate_mid)
+        Call W.CommonModule.SetC1RowGlyph(c1fg_cate_mid)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_med_term)
+        Call W.CommonModule.SetC1RowGlyph(c1fg_med_term)
 
         ' When the temporary tables hold rows, the user chooses whether to resume from them. The
         ' answer decides both the title suffix and which tables are read below.
@@ -44,20 +44,20 @@ Public Class FormEkarteMedicalTerm
             ' temporary tables O and S are read.
             If Not isTempLoaded Then
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.P, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.P, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtCateMid)
                 End Using
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.x, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.x, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtMedTerm)
                 End Using
             Else
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.O, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.O, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtCateMid)
                 End Using
                 Using dac = New SqlClient.SqlDataAdapter(String.Concat(
-                    W.ap.bcw, W.ad.S, W.ap.bcv), W.ad.W)
+                    W.ap.bcw, W.ad.S, W.ap.bcv), W.ClsConst.CONN_STR_1)
                     dac.Fill(dtMedTerm)
                 End Using
             End If
@@ -101,7 +101,7 @@ Public Class FormEkarteMedicalTerm
         Dim ret As Boolean = False
 
         Try
-            Using cn = New SqlClient.SqlConnection(W.ad.W)
+            Using cn = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm = cn.CreateCommand
                 cm.CommandText = String.Concat(W.ap.bfw, W.ad.O, W.ap.bcv)
@@ -231,7 +231,7 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_cate_mid_add.Click
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim dispid As Integer = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzj)
         Dim cateid As String = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzk)
@@ -476,7 +476,7 @@ Public Class FormEkarteMedicalTerm
     Private Sub ButtonAdd_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_add.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         Dim dispid As Integer = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzj)
         Dim cateid As String = c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzk)
@@ -500,7 +500,7 @@ Public Class FormEkarteMedicalTerm
     Private Sub ButtonEdit_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_edit.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         ' Edit needs a selected term; delete makes the same check.
         If c1fg_med_term.Row < c1fg_med_term.Rows.Fixed Then
@@ -542,7 +542,7 @@ Public Class FormEkarteMedicalTerm
                     If pos <> -1 Then
                         c1fg_med_term.Row = pos
                     Else
-                        Call W.W.SelectNearRow(rline, c1fg_med_term)
+                        Call W.CommonModule.SelectNearRow(rline, c1fg_med_term)
                     End If
                 End If
             End If
@@ -555,7 +555,7 @@ Public Class FormEkarteMedicalTerm
     Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                             Handles btn_delete.Click
 
-        W.W.EraseNotice()
+        W.CommonModule.EraseNotice()
 
         If c1fg_med_term.Row < c1fg_med_term.Rows.Fixed Then
             MessageBox.Show(W.ap.hzc, W.ap.bdk, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -631,7 +631,7 @@ Public Class FormEkarteMedicalTerm
 
                 Call Clear_cate_mid()
                 Call AddCateMidToC1fg(m_dispid)
-                W.W.SelectNearRow(new_focus_catemid_row, c1fg_cate_mid)
+                W.CommonModule.SelectNearRow(new_focus_catemid_row, c1fg_cate_mid)
                 Exit Sub
             End If
         Else
@@ -674,7 +674,7 @@ Public Class FormEkarteMedicalTerm
         ' The term grid is rebuilt and the row nearest the old position is selected.
         Dim curr_row As Integer = c1fg_med_term.Row
         Call ClearAndAddMedTermToC1fg(CInt(c1fg_cate_mid(c1fg_cate_mid.Row, W.ap.hzj)), catemid)
-        W.W.SelectNearRow(curr_row, c1fg_med_term)
+        W.CommonModule.SelectNearRow(curr_row, c1fg_med_term)
         c1fg_med_term.Focus()
         isChanged = True
     End Sub
@@ -691,7 +691,7 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub commitEkarteMedinals()
         Try
-            Using cn = New SqlClient.SqlConnection(W.ad.W)
+            Using cn = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm = cn.CreateCommand
                 ' Every statement below runs under this one transaction. If any of them throws
@@ -796,7 +796,7 @@ Public Class FormEkarteMedicalTerm
 
     Private Sub saveEkarteMedTermTemp()
         Try
-            Using cn = New SqlClient.SqlConnection(W.ad.W)
+            Using cn = New SqlClient.SqlConnection(W.ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cm = cn.CreateCommand
                 cm.CommandText = String.Concat(W.ap.dlt, W.ad.ca, W.ap.bcv)

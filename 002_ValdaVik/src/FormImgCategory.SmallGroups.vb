@@ -14,7 +14,7 @@ Partial Public Class FormImgCategory
     ''' <param name="sender">イベント送信オブジェクト</param>
     ''' <param name="e">イベントデータ</param>
     Private Sub btn_small_grp_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_small_grp_delete.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
 
         With c1fg_small_grp
             ' Row is below Rows.Fixed when no data row is selected, for example -1 or a header
@@ -66,10 +66,10 @@ Partial Public Class FormImgCategory
                 Call afm(_grp_large_id)
 
                 '削除した後、カーソルを次の行に移動させる
-                Call Global.W.W.SelectNearRow(_row, c1fg_small_grp)
+                Call Global.W.CommonModule.SelectNearRow(_row, c1fg_small_grp)
 
                 '通知メッセージ表示
-                Call Global.W.W.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm2 & CStr(Global.W.ap.bew()), Me)
+                Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm2 & CStr(Global.W.ap.bew()), Me)
 
                 '点数変更フラグを立てる
                 afi = True
@@ -148,7 +148,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッド　追加ボタン押下時
     Private Sub btn_other_grp_add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_other_grp_add.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
 
         '現在選択行の大分類名、中分類名を取得
         Dim gb_nm1 As String = CStr(c1fg_category.Item(c1fg_category.Row, CStr(Global.W.ap.hhy())))
@@ -159,7 +159,7 @@ Partial Public Class FormImgCategory
 
         If New DialogImgOtherGrpAddEdit(afh, gb_nm1, gb_nm2, gb_nm3, grp_small_id).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '通知メッセージ表示
-            Call Global.W.W.ShowNotice(CStr(Global.W.ap.hib()), Me)
+            Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.hib()), Me)
             Call set_other_grp(grp_small_id)
             ' The last row of the reloaded grid is selected after adding.
             c1fg_other_grp.Row = c1fg_other_grp.Rows.Count - 1
@@ -170,7 +170,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッド 編集ボタン押下時
     Private Sub btn_other_grp_edit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_other_grp_edit.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
         '現在選択行の大分類名、中分類名を取得
         Dim gb_nm1 As String = CStr(c1fg_category.Item(c1fg_category.Row, CStr(Global.W.ap.hhy())))
         Dim gb_nm2 As String = CStr(c1fg_large_grp.Item(c1fg_large_grp.Row, CStr(Global.W.ap.cal())))
@@ -182,7 +182,7 @@ Partial Public Class FormImgCategory
 
         If New DialogImgOtherGrpAddEdit(afh, gb_nm1, gb_nm2, gb_nm3, _dr).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '通知メッセージ表示
-            Call Global.W.W.ShowNotice(CStr(Global.W.ap.hia()), Me)
+            Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.hia()), Me)
             ' The row index is kept across the reload so the same position stays selected after
             ' editing.
             Dim _row As Integer = c1fg_other_grp.Row
@@ -195,7 +195,7 @@ Partial Public Class FormImgCategory
 
     'その他グリッド 行削除ボタン押下時
     Private Sub btn_other_grp_delete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_other_grp_delete.Click
-        Call Global.W.W.EraseNotice()
+        Call Global.W.CommonModule.EraseNotice()
         With c1fg_other_grp
 
             If .Row < .Rows.Fixed Then
@@ -237,9 +237,9 @@ Partial Public Class FormImgCategory
                 Dim _row As Integer = .Row
                 'その他情報を再描画
                 Call set_other_grp(_grp_small_id)
-                Call Global.W.W.SelectNearRow(_row, c1fg_other_grp)
+                Call Global.W.CommonModule.SelectNearRow(_row, c1fg_other_grp)
                 '通知メッセージ表示
-                Call Global.W.W.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm & CStr(Global.W.ap.bew()), Me)
+                Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.bes()) & gb_nm & CStr(Global.W.ap.bew()), Me)
                 '点数変更フラグを立てる
                 afi = True
             End If
@@ -279,20 +279,20 @@ Partial Public Class FormImgCategory
     ''' <returns>True:成功、False:失敗</returns>
     Private Function update_category_tables() As Boolean
         Dim result As Boolean = False
-        Using cn As New SqlConnection(Global.W.ad.W)
+        Using cn As New SqlConnection(Global.W.ClsConst.CONN_STR_1)
             Dim cmd As SqlCommand = cn.CreateCommand()
             cn.Open()
             ' All eight commands share this one transaction. Commit is reached only after every
             ' table step has run, so the master tables are never left half-written.
             cmd.Transaction = cn.BeginTransaction()
             Try
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_CATEGORY & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_CATEGORY & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_LARGE_GRP & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_LARGE_GRP & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_SMALL_GRP & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_SMALL_GRP & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ad.MST_IMG_OTHER_GRP & CStr(Global.W.ap.bcv())
+                cmd.CommandText = CStr(Global.W.ap.efn()) & Global.W.ClsConst.MST_IMG_OTHER_GRP & CStr(Global.W.ap.bcv())
                 cmd.ExecuteNonQuery()
 
                 cmd.CommandText = get_category_sql()
@@ -338,7 +338,7 @@ Partial Public Class FormImgCategory
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hhm())))
             ' Each row appends its whole statement. All rows then run in one CommandText with a
             ' single ExecuteNonQuery.
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_CATEGORY)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_CATEGORY)
             sb.Append(CStr(Global.W.ap.hho()))
             sb.Append(CStr(Global.W.ap.hhp()))
             sb.Append(CStr(Global.W.ap.hhq()))
@@ -361,7 +361,7 @@ Partial Public Class FormImgCategory
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hhg())))
             Dim _category_id As Integer = CInt(_dr(CStr(Global.W.ap.hhh())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hhf())))
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_LARGE_GRP)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_LARGE_GRP)
             sb.Append(CStr(Global.W.ap.hhi()))
             sb.Append(CStr(Global.W.ap.hhj()))
             sb.Append(CStr(Global.W.ap.hhk()))
@@ -384,7 +384,7 @@ Partial Public Class FormImgCategory
             Dim _large_id As Integer = CInt(_dr(CStr(Global.W.ap.hgz())))
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hha())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hgy())))
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_SMALL_GRP)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_SMALL_GRP)
             sb.Append(CStr(Global.W.ap.hhb()))
             sb.Append(CStr(Global.W.ap.hhc()))
             sb.Append(CStr(Global.W.ap.hhd()))
@@ -409,7 +409,7 @@ Partial Public Class FormImgCategory
             ' back the whole save.
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hgt())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hgq())))
-            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ad.MST_IMG_OTHER_GRP)
+            sb.Append(CStr(Global.W.ap.bcn()) & Global.W.ClsConst.MST_IMG_OTHER_GRP)
             sb.Append(CStr(Global.W.ap.hgu()))
             sb.Append(CStr(Global.W.ap.hgv()))
             sb.Append(CStr(Global.W.ap.hgw()))

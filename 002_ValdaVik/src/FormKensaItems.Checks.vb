@@ -53,10 +53,10 @@ Partial Public Class FormKensaItems
                 Me.is_updated = True
             Catch ex As Exception
                 comm.Transaction.Rollback()
-                Global.W.W.EventChangedData(ex.Message)
+                Global.W.CommonModule.EventChangedData(ex.Message)
             End Try
         End Using
-        Global.W.W.ati(table)
+        Global.W.CommonModule.DeleteMstFile(table)
     End Sub
 
     ''' <summary>
@@ -134,9 +134,9 @@ Partial Public Class FormKensaItems
                " WHERE " & ColumnName.CODE & " IN (" & String.Join(",", names) & ")"
     End Function
 
-    ' 共通処理 (W.W)
+    ' 共通処理 (W.CommonModule)
     Private NotInheritable Class c
-        Inherits Global.W.W
+        Inherits Global.W.CommonModule
     End Class
 
     ' SQL の組み立て
@@ -180,22 +180,22 @@ Partial Public Class FormKensaItems
         End Function
         Friend Shared ReadOnly Property CONNECTION_STRING As String
             Get
-                Return Global.W.ad.W
+                Return Global.W.ClsConst.CONN_STR_1
             End Get
         End Property
         Friend Shared ReadOnly Property TMP_BLOOD_EXAM_ITEM As String
             Get
-                Return Global.W.ad.TMP_BLOOD_EXAM_ITEM
+                Return Global.W.ClsConst.TMP_BLOOD_EXAM_ITEM
             End Get
         End Property
         Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
             Get
-                Return Global.W.ad.MST_BLOOD_EXAM_ITEM
+                Return Global.W.ClsConst.MST_BLOOD_EXAM_ITEM
             End Get
         End Property
         Friend Shared ReadOnly Property MST_BLOOD_EXAM_USER As String
             Get
-                Return Global.W.ad.MST_BLOOD_EXAM_USER
+                Return Global.W.ClsConst.MST_BLOOD_EXAM_USER
             End Get
         End Property
         Friend Shared ReadOnly Property [IsNot] As String

@@ -72,17 +72,17 @@ Partial Public Class FormRyokin
         End Set
     End Property
 
-    ''' <summary>接続文字列 (W.ad.W)</summary>
+    ''' <summary>接続文字列 (W.ClsConst.CONN_STR_1)</summary>
     Private Shared ReadOnly Property ConnectionString As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 
-    ''' <summary>接続文字列 (W.ad.W)</summary>
+    ''' <summary>接続文字列 (W.ClsConst.CONN_STR_1)</summary>
     Private Shared ReadOnly Property SqlServerDataAccess As String
         Get
-            Return W.ad.W
+            Return W.ClsConst.CONN_STR_1
         End Get
     End Property
 
@@ -209,7 +209,7 @@ Partial Public Class FormRyokin
 
     ''' <summary>文字列のバイト数 (Shift_JIS)</summary>
     Private Shared Function GetByteCount(ByVal value As String) As Integer
-        Return W.W.GetLenBByTextBox(value)
+        Return W.CommonModule.GetLenBByTextBox(value)
     End Function
 
 #End Region

@@ -33,8 +33,8 @@ Public Class FormSetRyokin
 
         'デバイス依存の設定とレイアウトの復元
         'フォントサイズを紐づけてから
-        Call W.W.SetC1FlexGridBase(c1fg_specset)
-        Call W.W.SetC1FlexGridBase(c1fg_specset_data)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_specset)
+        Call W.CommonModule.SetC1FlexGridBase(c1fg_specset_data)
 
         Call Show_specset()
 
@@ -50,12 +50,12 @@ Public Class FormSetRyokin
     '---------------------------
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         '確定
         If MessageBox.Show(ap.Pub_Msg.MSG_QUESITON012, ap.Pub_Msg.MSG_TITLE_DEFAULT, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
 
-            Dim cn As New SqlConnection(ad.W)
+            Dim cn As New SqlConnection(ClsConst.CONN_STR_1)
             Try
                 Dim cm As SqlCommand = cn.CreateCommand
                 cn.Open()
@@ -67,10 +67,10 @@ Public Class FormSetRyokin
 
 
                     'マスタテーブル 削除
-                    cm.CommandText = "DELETE FROM " & ad.MST_SPECSET & ap.Str_DelEnd
+                    cm.CommandText = "DELETE FROM " & ClsConst.MST_SPECSET & ap.Str_DelEnd
                     cm.ExecuteNonQuery()
                     '詳細テーブル 削除
-                    cm.CommandText = "DELETE FROM " & ad.MST_SPECSET_DETAIL & ap.Str_DelEnd
+                    cm.CommandText = "DELETE FROM " & ClsConst.MST_SPECSET_DETAIL & ap.Str_DelEnd
                     cm.ExecuteNonQuery()
 
                     'マスタテーブル 挿入
@@ -117,7 +117,7 @@ Public Class FormSetRyokin
     '---------------------------
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
 
-        Call W.W.EraseNotice()
+        Call W.CommonModule.EraseNotice()
 
         ' With nothing changed, the dialog closes without asking.
         If flag_changed Then
@@ -142,7 +142,7 @@ Public Class FormSetRyokin
         For Each dr As DataRow In tb_specset.Rows
             Dim idx As Integer = dr(ap.Com_Col.SET_ID)
             Dim specname As String = dr(ap.Com_Col.SET_NAME)
-            InsSQL.Append("INSERT INTO " & ad.MST_SPECSET & ap.Str_InsTbl)
+            InsSQL.Append("INSERT INTO " & ClsConst.MST_SPECSET & ap.Str_InsTbl)
             InsSQL.Append(ap.Str_Null)
             InsSQL.Append(ap.Str_Values)
             InsSQL.Append(ap.Str_SQuart & idx & ap.Str_ValSep & Replace(specname, "'", "''") & ap.Str_SQuart)
@@ -171,7 +171,7 @@ Public Class FormSetRyokin
                 cls_id = dr(ap.Com_Col.PRCCLSS_ID)
                 itm_id = dr(ap.Com_Col.PRCITM_ID)
                 Dim prc As Integer = dr(ap.Com_Col.UNITPRICE)
-                InsSQL.Append("INSERT INTO " & ad.MST_SPECSET_DETAIL & ap.Str_InsTbl)
+                InsSQL.Append("INSERT INTO " & ClsConst.MST_SPECSET_DETAIL & ap.Str_InsTbl)
                 InsSQL.Append(ap.Com_Col.SET_ID)
                 InsSQL.Append(ap.Str_DetailCol2)
                 InsSQL.Append(ap.Str_DetailCol3)
@@ -193,8 +193,8 @@ Public Class FormSetRyokin
 
         Dim SelSQL As String
         'マスタ情報
-        SelSQL = ap.Str_Select & ap.Str_Asterisk & ap.Str_From & ad.MST_SPECSET & ap.Str_OrderBy & ap.Str_SET_ID 'Added IDX 2016.02.15
-        Using da As New SqlDataAdapter(SelSQL, ad.W)
+        SelSQL = ap.Str_Select & ap.Str_Asterisk & ap.Str_From & ClsConst.MST_SPECSET & ap.Str_OrderBy & ap.Str_SET_ID 'Added IDX 2016.02.15
+        Using da As New SqlDataAdapter(SelSQL, ClsConst.CONN_STR_1)
             ' The SET_ID primary key makes the table reject a second row with the same SET_ID.
             da.Fill(tb_specset)
             'マスタ　主キー設定
@@ -237,7 +237,7 @@ Public Class FormSetRyokin
         ' The grid is rebuilt only on OK; the new set is taken to be the last grid row.
         If fm.ShowDialog(Me) = DialogResult.OK Then
 
-            Call W.W.ShowNotice(ap.Pub_Msg.MSG_ADD_COMPLETE, Me)
+            Call W.CommonModule.ShowNotice(ap.Pub_Msg.MSG_ADD_COMPLETE, Me)
             '転記
             Call Show_specset()
             '新規作成した行へ
@@ -257,7 +257,7 @@ Public Class FormSetRyokin
         ' An edit may change the set ID, so the row is found by fm.specset_id_new, not by the old
         ' SET_ID.
         If fm.ShowDialog(Me) = DialogResult.OK Then
-            Call W.W.ShowNotice(ap.Pub_Msg.MSG_EDIT_COMPLETE, Me)
+            Call W.CommonModule.ShowNotice(ap.Pub_Msg.MSG_EDIT_COMPLETE, Me)
             '転記
             Call Show_specset()
             '該当行へ
@@ -289,7 +289,7 @@ Public Class FormSetRyokin
                 If CInt(tb_specset_data.Rows(idx).Item(ap.Com_Col.SET_ID)) = SET_ID Then tb_specset_data.Rows.RemoveAt(idx)
             Next
             '転記
-            Call W.W.ShowNotice(SET_NAME & ap.Str_Double & ap.Str_LAngle & SET_ID & ap.Str_RAngle & ap.Pub_Msg.MSG_DELETE_COMPLETE, Me)
+            Call W.CommonModule.ShowNotice(SET_NAME & ap.Str_Double & ap.Str_LAngle & SET_ID & ap.Str_RAngle & ap.Pub_Msg.MSG_DELETE_COMPLETE, Me)
             Call Show_specset()
             flag_changed = True
         End If
@@ -308,10 +308,10 @@ Public Class FormSetRyokin
         SelSQL &= "r." & ap.Com_Col.RYOSTA_DATE & ap.Str_Comma
         SelSQL &= "r." & ap.Com_Col.RYOFIN_DATE & ap.Str_Comma
         SelSQL &= "rc." & ap.Com_Col.CATEGORY_NAME
-        SelSQL &= ap.Str_From & ad.MST_SPECSET_DETAIL & ap.Str_sp & "sd" & ap.Str_Comma
-        SelSQL &= ap.Str_sp & ad.MST_RYOKIN & ap.Str_sp & "r"
+        SelSQL &= ap.Str_From & ClsConst.MST_SPECSET_DETAIL & ap.Str_sp & "sd" & ap.Str_Comma
+        SelSQL &= ap.Str_sp & ClsConst.MST_RYOKIN & ap.Str_sp & "r"
         SelSQL &= ap.Str_Comma
-        SelSQL &= ap.Str_sp & ad.MST_RYOKIN_CATEGORY & ap.Str_sp & "rc"
+        SelSQL &= ap.Str_sp & ClsConst.MST_RYOKIN_CATEGORY & ap.Str_sp & "rc"
         ' This is an inner join, so detail rows with no matching fee item or category are never
         ' loaded, and confirm does not write them back after the full delete.
         SelSQL &= ap.Str_Where _
@@ -324,7 +324,7 @@ Public Class FormSetRyokin
             & "sd." & ap.Com_Col.SET_ID & ap.Str_Comma _
             & "sd." & ap.Com_Col.PRCCLSS_ID & ap.Str_Comma _
             & "sd." & ap.Com_Col.PRCITM_ID
-        Using da As New SqlDataAdapter(SelSQL, ad.W)
+        Using da As New SqlDataAdapter(SelSQL, ClsConst.CONN_STR_1)
             Try
                 da.Fill(tb_specset_data)
             Catch ex As Exception

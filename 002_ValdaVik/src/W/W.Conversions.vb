@@ -1,15 +1,8 @@
-' W.W: the conversions and checks of values the screens call (byte counts, numbers, Excel dates, DBNull).
+' W.CommonModule: the conversions and checks of values the screens call (byte counts, numbers, Excel dates, DBNull).
 Imports System.Text
 
 Namespace Global.W
-    Partial Friend Class W
-
-        ''' <summary>
-        ''' 文字列のバイト数 (Shift_JIS)
-        ''' </summary>
-        Friend Shared Function atj(str As String) As Integer
-            Return GetLenBByTextBox(str)
-        End Function
+    Partial Friend Class CommonModule
 
         ''' <summary>
         ''' エクセルの日付 (シリアル値または日付文字列) を書式の文字列にする。mark を含む値や日付でない値はそのまま返す

@@ -1,9 +1,9 @@
-' W.W: the handlers the screens join to their text boxes and combo boxes, under the names each screen uses
+' W.CommonModule: the handlers the screens join to their text boxes and combo boxes, under the names each screen uses
 ' (select all on entry, IME mode, Enter as TAB, key checks and byte limits, full and half width).
 Imports System.Text
 
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
 #Region "テキストボックス (フォーカス取得)"
 
@@ -89,20 +89,6 @@ Namespace Global.W
         End Sub
 
         Friend Shared Sub ChangeControlBackColor_Enter_second(sender As Object, e As EventArgs)
-            txt_SelectAllEnter(sender, e)
-        End Sub
-
-        ''' <summary>
-        ''' テキストボックスにフォーカス取得時の全選択を設定する
-        ''' </summary>
-        Friend Shared Sub ati(c As System.Windows.Forms.TextBox)
-            SetEventTxtSelectAll(c)
-        End Sub
-
-        ''' <summary>
-        ''' テキストボックスの全選択 (フォーカス取得)
-        ''' </summary>
-        Friend Shared Sub ath(sender As Object, e As EventArgs)
             txt_SelectAllEnter(sender, e)
         End Sub
 
@@ -252,13 +238,6 @@ Namespace Global.W
             If TypeOf sender Is System.Windows.Forms.TextBox Then
                 TextBoxByteSizeLimit(sender, e)
             End If
-        End Sub
-
-        ''' <summary>
-        ''' Enterキーが押されたらTABにする
-        ''' </summary>
-        Friend Shared Sub ati(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-            txt_KeyPress(sender, e)
         End Sub
 
         ''' <summary>

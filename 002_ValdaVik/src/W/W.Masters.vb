@@ -1,34 +1,27 @@
-' W.W: the master helpers the screens call: reloading a master after an update, the delete SQL for the rows
+' W.CommonModule: the master helpers the screens call: reloading a master after an update, the delete SQL for the rows
 ' gone from a list, the fee name and price of a fee number.
 Namespace Global.W
-    Partial Friend Class W
+    Partial Friend Class CommonModule
 
         ''' <summary>
-        ''' マスタ更新後の再読込 (ati と同じ)
+        ''' マスタ更新後の再読込 (DeleteMstFile と同じ)
         ''' </summary>
         Friend Shared Sub Refreshad(tblname As String)
-            ati(tblname)
+            DeleteMstFile(tblname)
         End Sub
 
         ''' <summary>
-        ''' マスタを更新した後の読み直し (ati と同じ)
+        ''' マスタを更新した後の読み直し (DeleteMstFile と同じ)
         ''' </summary>
         Friend Shared Sub ReLoadTables(tblname As String)
-            ati(tblname)
+            DeleteMstFile(tblname)
         End Sub
 
         ''' <summary>
-        ''' マスタを更新した後の読み直し (ati と同じ)
-        ''' </summary>
-        Friend Shared Sub DeleteMstFile(tblname As String)
-            ati(tblname)
-        End Sub
-
-        ''' <summary>
-        ''' マスタを更新した後の読み直し (ati と同じ)
+        ''' マスタを更新した後の読み直し (DeleteMstFile と同じ)
         ''' </summary>
         Friend Shared Sub OverWriteMst(tblname As String)
-            ati(tblname)
+            DeleteMstFile(tblname)
         End Sub
 
         ''' <summary>
@@ -55,7 +48,7 @@ Namespace Global.W
                 Exit Sub
             End If
             Try
-                Using da As New System.Data.SqlClient.SqlDataAdapter(SQL_SELECT_ALL & ad.MST_RYOKIN & " WHERE " & ap.bfz() & " = @no", CN_STRING)
+                Using da As New System.Data.SqlClient.SqlDataAdapter(SQL_SELECT_ALL & ClsConst.MST_RYOKIN & " WHERE " & ap.bfz() & " = @no", CN_STRING)
                     da.SelectCommand.Parameters.AddWithValue("@no", CInt(ryokinNo))
                     Dim dt As New DataTable
                     da.Fill(dt)
