@@ -11,7 +11,7 @@ namespace EvviZo
 		// FormDM.4.cs:349,375: is the text a valid date; on failure message holds the text shown to the user.
 		internal static bool DatePicker(string text, ref string message)
 		{
-			return global::w.e.a(text, ref message);
+			return global::w.EtcFunction.a(text, ref message);
 		}
 
 		// FormDM.4.cs:331 (the surname box's MouseClick)

@@ -1,7 +1,7 @@
 using System;
 using System.Windows.Forms;
 using VBA = Microsoft.VisualBasic;
-using AdjustUtility = w.e;
+using AdjustUtility = w.EtcFunction;
 
 namespace EvviZo
 {

@@ -83,7 +83,7 @@ namespace EvviZo
 				return;
 			}
 			string percent = cmb_size.SelectedItem.ToString().TrimEnd('%');
-			global::w.e.SetRegValue((string)global::g.kk.zac(), global::w.ac.REG_NAME_APPSIZE, (float.Parse(percent) / 100f).ToString());
+			global::w.EtcFunction.SetRegValue((string)global::g.kk.zac(), global::w.ac.REG_NAME_APPSIZE, (float.Parse(percent) / 100f).ToString());
 			DialogResult = DialogResult.OK;
 			Close();
 		}

@@ -31,7 +31,7 @@ namespace EvviZo
 
 			internal static void ShowNotice(string message)
 			{
-				global::w.e.ShowNotice(message);
+				global::w.EtcFunction.ShowNotice(message);
 			}
 		}
 

@@ -2312,7 +2312,7 @@ namespace EvviZo
                     return;
                 }
                 number = this.FormatCustNo(number);
-                if (global::w.e.ExistsCustNo(number))
+                if (global::w.EtcFunction.ExistsCustNo(number))
                 {
                     MessageBox.Show("この顧客番号は使われています。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return;
@@ -2404,7 +2404,7 @@ namespace EvviZo
         // 顧客名：長さ（バイト数）とふりがな
         private bool IsNameSizeValid(TextBox box)
         {
-            return global::w.e.GetByteSizeFromString(box.Text) <= 40;
+            return global::w.EtcFunction.GetByteSizeFromString(box.Text) <= 40;
         }
 
         private bool IsKanaValid()
@@ -2424,7 +2424,7 @@ namespace EvviZo
 
         private bool IsOwnerNameValid()
         {
-            return global::w.e.GetByteSizeFromString(this.tbx_owner_name.Text) <= 40;
+            return global::w.EtcFunction.GetByteSizeFromString(this.tbx_owner_name.Text) <= 40;
         }
 
         // 名前を消したら、そのふりがなも消す（読みは IME の変換で足されていくだけなので）
@@ -2462,7 +2462,7 @@ namespace EvviZo
         private void tbx_owner_addr_TextChanged(object sender, EventArgs e) { this.edit_flag = true; }
         private void tbx_owner_name_kana_TextChanged(object sender, EventArgs e)
         {
-            this.lbl_warn_owner_kana.Visible = global::w.e.GetByteSizeFromString(this.tbx_owner_name_kana.Text) > 40;
+            this.lbl_warn_owner_kana.Visible = global::w.EtcFunction.GetByteSizeFromString(this.tbx_owner_name_kana.Text) > 40;
         }
         private void tbx_owner_postcode_KeyDown(object sender, KeyEventArgs e) { this.MoveNextOnEnter(sender, e); }
         private void tbx_owner_postcode_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e) { if (e.KeyCode == Keys.Tab) e.IsInputKey = false; }
@@ -2640,7 +2640,7 @@ namespace EvviZo
             while (this.lbx_blank_customer_no.Items.Count < 20)
             {
                 string text = this.FormatCustNo(Conversions.ToString(number));
-                if (!global::w.e.ExistsCustNo(text))
+                if (!global::w.EtcFunction.ExistsCustNo(text))
                 {
                     this.lbx_blank_customer_no.Items.Add(text);
                 }

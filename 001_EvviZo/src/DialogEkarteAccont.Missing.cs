@@ -81,11 +81,11 @@ namespace EvviZo
 		// .cs:1946 (OK): a stored spec is saved only while no other computer holds its lock; else who holds it is told.
 		private bool can_save_spec(int flag_transfer)
 		{
-			if (global::w.e.LockSpec(flag_transfer))
+			if (global::w.EtcFunction.LockSpec(flag_transfer))
 			{
 				return true;
 			}
-			global::w.e.ShowLockingMsg(flag_transfer);
+			global::w.EtcFunction.ShowLockingMsg(flag_transfer);
 			return false;
 		}
 
@@ -110,7 +110,7 @@ namespace EvviZo
 			foreach (TextBox dateBox in new TextBox[] { this.tbx_onsetdate1_pf, this.tbx_onsetdate2_pf })
 			{
 				string err = "";
-				if (dateBox.Text != "" && !global::w.e.a(dateBox.Text, ref err))
+				if (dateBox.Text != "" && !global::w.EtcFunction.a(dateBox.Text, ref err))
 				{
 					MessageBox.Show(err, (string)global::g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					dateBox.Focus();

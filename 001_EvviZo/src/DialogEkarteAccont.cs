@@ -2040,7 +2040,7 @@ namespace EvviZo {
         /// value passed in.
         /// </summary>
         private decimal get_discount_for_product(decimal ParamDiscount) {
-            switch (global::w.e.xet()) {
+            switch (global::w.EtcFunction.xet()) {
                 case global::w.ac.ProductType.Light:
                 case global::w.ac.ProductType.Standard:
                     ParamDiscount = 0m;
@@ -2304,23 +2304,23 @@ namespace EvviZo {
                 result = (string)global::g.kk.zeb();
             } else if (byteCount > pos4) {
                 // Above 56 bytes, the pieces are joined in the order 46, 48, 54, 56.
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos1))
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos1))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos2))
+                    + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos2))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos3))
+                    + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos3))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos4));
+                    + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos4));
             } else if (byteCount <= pos2) {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos1)) + (string)global::g.kk.zec();
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos1)) + (string)global::g.kk.zec();
             } else if (byteCount <= pos3) {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos1)) + (string)global::g.kk.zed() + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos2)) + (string)global::g.kk.zee();
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos1)) + (string)global::g.kk.zed() + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos2)) + (string)global::g.kk.zee();
             } else if (byteCount <= pos4) {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos1))
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos1))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos2))
+                    + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos2))
                     + (string)global::g.kk.zae()
-                    + Conversions.ToString(global::w.e.GetStrPosFromByteAry(textBytes, pos3))
+                    + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(textBytes, pos3))
                     + (string)global::g.kk.zee();
             }
             return result;
@@ -2611,8 +2611,8 @@ namespace EvviZo {
             // This backs up the KeyPressEdit limit. Pasted or IME-composed text skips the per-key
             // check, so the editor text is cut to 60 bytes after every change. This handler runs
             // for every column's text editor, not only the name column.
-            if (editBox != null && global::w.e.GetByteSizeFromString(editBox.Text) > 60) {
-                editBox.Text = global::w.e.GetLeftBString(editBox.Text, 60);
+            if (editBox != null && global::w.EtcFunction.GetByteSizeFromString(editBox.Text) > 60) {
+                editBox.Text = global::w.EtcFunction.GetLeftBString(editBox.Text, 60);
             }
         }
 

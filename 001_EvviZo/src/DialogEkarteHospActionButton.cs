@@ -379,7 +379,7 @@ using Microsoft.VisualBasic.CompilerServices;
             {
                 this.btn_account.Enabled = false;
             }
-            global::w.e.SetAnimation(this, 60);
+            global::w.EtcFunction.SetAnimation(this, 60);
         }
 
         /// <summary>

@@ -696,7 +696,7 @@ namespace EvviZo
 		/// <summary>診療記録を削除する</summary>
 		private void delete_medical_record(int record_num)
 		{
-			if (!global::w.e.CheckLicense(true)) {
+			if (!global::w.EtcFunction.CheckLicense(true)) {
 				return;
 			}
 			if (MessageBox.Show((string)global::g.kk.ayto(), (string)global::g.kk.aghz(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) != DialogResult.Yes) {
@@ -727,7 +727,7 @@ namespace EvviZo
 
 						cmd.Transaction.Commit();
 					}
-					global::w.e.ShowNotice((string)global::g.kk.aytq(), My.MyProject.Forms.MDIParentStart);
+					global::w.EtcFunction.ShowNotice((string)global::g.kk.aytq(), My.MyProject.Forms.MDIParentStart);
 				} catch (Exception ex) {
 					MessageBox.Show((string)global::g.kk.anmd() + ex.Message, (string)global::g.kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				}
@@ -752,7 +752,7 @@ namespace EvviZo
 				tbx.Text = this.origin_data;
 				tbx.TextChanged += data_entry_change;
 				tbx.SelectionStart = this.origin_selection_start;
-				global::w.e.cursol_move_index_of_textbox(tbx, this.origin_cursor_index);
+				global::w.EtcFunction.cursol_move_index_of_textbox(tbx, this.origin_cursor_index);
 				this.origin_data = null;
 				this.origin_selection_start = 0;
 				this.origin_cursor_index = 0;
@@ -780,7 +780,7 @@ namespace EvviZo
 		}
 		private void tbx_Validating(object sender, System.ComponentModel.CancelEventArgs e)
 		{
-			this.focus_location = global::w.e.get_cursor_position();
+			this.focus_location = global::w.EtcFunction.get_cursor_position();
 		}
 		private void c1tbx_time_TextChanged(object sender, EventArgs e)
 		{
@@ -834,7 +834,7 @@ namespace EvviZo
 					if (dt_clinic.Rows.Count > 0) {
 						string clinic_name = Conversions.ToString(dt_clinic.Rows[0][(string)global::g.kk.zde()]);
 						string clinic_code = Conversions.ToString(dt_clinic.Rows[0][(string)global::g.kk.zdf()]);
-						items.Add(clinic_code + Strings.Space(Math.Max(0, 5 - global::w.e.GetByteSizeFromString(clinic_code))) + clinic_name);
+						items.Add(clinic_code + Strings.Space(Math.Max(0, 5 - global::w.EtcFunction.GetByteSizeFromString(clinic_code))) + clinic_name);
 					}
 				}
 				using (SqlDataAdapter da_vet = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_VET + (string)global::g.kk.zdd(), global::w.ac.tsd)) {
@@ -842,7 +842,7 @@ namespace EvviZo
 					da_vet.Fill(dt_vet);
 					foreach (System.Data.DataRow dr in dt_vet.Rows) {
 						string vet_code = Conversions.ToString(dr[(string)global::g.kk.zdi()]);
-						items.Add(vet_code + Strings.Space(Math.Max(0, 5 - global::w.e.GetByteSizeFromString(vet_code))) + Conversions.ToString(dr[(string)global::g.kk.aana()]));
+						items.Add(vet_code + Strings.Space(Math.Max(0, 5 - global::w.EtcFunction.GetByteSizeFromString(vet_code))) + Conversions.ToString(dr[(string)global::g.kk.aana()]));
 					}
 				}
 				using (SqlDataAdapter da_staff = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_STAFF + (string)global::g.kk.aamy(), global::w.ac.tsd)) {
@@ -850,7 +850,7 @@ namespace EvviZo
 					da_staff.Fill(dt_staff);
 					foreach (System.Data.DataRow dr in dt_staff.Rows) {
 						string staff_code = Conversions.ToString(dr[(string)global::g.kk.aytg()]);
-						items.Add(staff_code + Strings.Space(Math.Max(0, 5 - global::w.e.GetByteSizeFromString(staff_code))) + Conversions.ToString(dr[(string)global::g.kk.aamx()]));
+						items.Add(staff_code + Strings.Space(Math.Max(0, 5 - global::w.EtcFunction.GetByteSizeFromString(staff_code))) + Conversions.ToString(dr[(string)global::g.kk.aamx()]));
 					}
 				}
 			} catch (Exception ex) {
@@ -922,7 +922,7 @@ namespace EvviZo
 
 		private void btn_add_today_Click(object sender, System.EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true)) {
+			if (!global::w.EtcFunction.CheckLicense(true)) {
 				return;
 			}
 			add_today();

@@ -505,7 +505,7 @@ namespace EvviZo
 
 		private void btn_add_consult_today_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -543,7 +543,7 @@ namespace EvviZo
 		// The chosen record takes the entries.
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -561,7 +561,7 @@ namespace EvviZo
 		// The entries become a new record of the day shown.
 		private void btn_add_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -675,7 +675,7 @@ namespace EvviZo
 		// The day-choosing calendar under the button; its day gets a consult when it closes.
 		private void select_consult_day(Button button)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

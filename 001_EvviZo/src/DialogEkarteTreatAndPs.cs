@@ -448,7 +448,7 @@ namespace EvviZo
 
         private void tbx_name_Validating(object sender, System.ComponentModel.CancelEventArgs e)
         {
-            m_point0 = global::w.e.xes();
+            m_point0 = global::w.EtcFunction.xes();
         }
 
         private void rbtn_unit_KeyPress(object sender, KeyPressEventArgs e)
@@ -571,7 +571,7 @@ namespace EvviZo
                 return;
             }
 
-            global::w.e.ShowNotice((string)global::g.kk.zos() + Conversions.ToString(set_no) + (string)global::g.kk.airg(), this);
+            global::w.EtcFunction.ShowNotice((string)global::g.kk.zos() + Conversions.ToString(set_no) + (string)global::g.kk.airg(), this);
             RefreshPsSets();
         }
 
@@ -756,7 +756,7 @@ namespace EvviZo
             DialogEkartePsSetDel dlg = new DialogEkartePsSetDel(m_dtPsSet);
             if (dlg.ShowDialog(this) == DialogResult.OK)
             {
-                global::w.e.ShowNotice((string)global::g.kk.ayba(), this);
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.ayba(), this);
                 RefreshPsSets();
             }
         }
@@ -845,7 +845,7 @@ namespace EvviZo
                 ApplyMedicineFilter();
 
                 string reg_value = Conversions.ToString(col) + (string)global::g.kk.zae() + Conversions.ToString((int)m_now_sort_type);
-                global::w.e.SetRegValue((string)global::g.kk.zac(), global::w.ac.pa, reg_value);
+                global::w.EtcFunction.SetRegValue((string)global::g.kk.zac(), global::w.ac.pa, reg_value);
             }
             catch (Exception)
             {

@@ -1058,7 +1058,7 @@ namespace EvviZo
 		private string createInsertSQLofCust(string pCustNo, string pFamilyName, string pFirstName, string pEmail, string pTel)
 		{
 			StringBuilder stringBuilder = new StringBuilder();
-			int clinicNo = global::w.e.GetClinicNo();
+			int clinicNo = global::w.EtcFunction.GetClinicNo();
 			stringBuilder.Append((string)kk.zej() + ac.TBL_CUSTDATA);
 			stringBuilder.Append((string)kk.aarv());
 			stringBuilder.Append((string)kk.zgb());

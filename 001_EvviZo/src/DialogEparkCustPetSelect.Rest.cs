@@ -140,12 +140,12 @@ namespace EvviZo
 
 		private void b2(object sender, EventArgs e)
 		{
-			this.lbl_warn_custnamesize.Visible = global::w.e.GetByteSizeFromString(this.tbx_p2_cust_family_name.Text + this.tbx_p2_cust_first_name.Text) > ac.MAX_CUSTNAME;
+			this.lbl_warn_custnamesize.Visible = global::w.EtcFunction.GetByteSizeFromString(this.tbx_p2_cust_family_name.Text + this.tbx_p2_cust_first_name.Text) > ac.MAX_CUSTNAME;
 		}
 
 		private void bX(object sender, EventArgs e)
 		{
-			this.lbl_p2_warn_petnamesize.Visible = global::w.e.GetByteSizeFromString(this.tbx_p2_pet_name.Text) > ac.MAX_PETNAME;
+			this.lbl_p2_warn_petnamesize.Visible = global::w.EtcFunction.GetByteSizeFromString(this.tbx_p2_pet_name.Text) > ac.MAX_PETNAME;
 		}
 
 		private void bV(object sender, EventArgs e)

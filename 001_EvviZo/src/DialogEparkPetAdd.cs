@@ -11,7 +11,7 @@ using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using kk = global::g.kk;
 using FormMain = w.ac;
-using CommonUtil = w.e;
+using CommonUtil = w.EtcFunction;
 
 namespace EvviZo
 {

@@ -15,7 +15,7 @@ namespace EvviZo
     using System.Text;
     using System.Windows.Forms;
     using AppSettingInfo = App.Settings.AppConfig;
-    using CommonFunc = global::w.e;
+    using CommonFunc = global::w.EtcFunction;
     using GlobalMethod = global::w.ag;
 
     [DesignerGenerated]

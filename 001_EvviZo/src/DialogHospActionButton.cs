@@ -78,7 +78,7 @@ namespace EvviZo {
 			if (this.product_type == ac.ProductType.Light) {
 				this.btn_account.Enabled = false;
 			}
-			global::w.e.SetAnimation(this, 60);
+			global::w.EtcFunction.SetAnimation(this, 60);
 		}
 
 		private void DialogHospActionButton_Shown(object sender, EventArgs e) {

@@ -1,4 +1,4 @@
-using CommonUtil = global::w.e;
+using CommonUtil = global::w.EtcFunction;
 namespace EvviZo {
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class DialogInsRezeptAnicomOnlineMsg : System.Windows.Forms.Form {

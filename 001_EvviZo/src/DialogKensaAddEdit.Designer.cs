@@ -946,11 +946,11 @@ namespace EvviZo {
         }
 
         private void SetTextBoxEvents(System.Windows.Forms.TextBox d) {
-            d.Enter += new System.EventHandler(global::w.e.ChangeControlBackColor_Enter);
-            d.Enter += new System.EventHandler(global::w.e.a);
-            d.Leave += new System.EventHandler(global::w.e.ChangeControlBackColor_Leave);
-            d.KeyDown += new System.Windows.Forms.KeyEventHandler(global::w.e.EnterKeyChangeTabKey);
-            d.TextChanged += new System.EventHandler(global::w.e.TextBoxTextChangedCheck);
+            d.Enter += new System.EventHandler(global::w.EtcFunction.ChangeControlBackColor_Enter);
+            d.Enter += new System.EventHandler(global::w.EtcFunction.a);
+            d.Leave += new System.EventHandler(global::w.EtcFunction.ChangeControlBackColor_Leave);
+            d.KeyDown += new System.Windows.Forms.KeyEventHandler(global::w.EtcFunction.EnterKeyChangeTabKey);
+            d.TextChanged += new System.EventHandler(global::w.EtcFunction.TextBoxTextChangedCheck);
             d.ImeMode = System.Windows.Forms.ImeMode.Hiragana;
         }
 

@@ -572,7 +572,7 @@ namespace EvviZo
 		// 時刻: 時刻として読めるものは HH:mm に揃え、読めないものは消す
 		private void Wh(object sender, EventArgs e)
 		{
-			global::w.e.ChangeControlBackColor_Leave(sender, e);
+			global::w.EtcFunction.ChangeControlBackColor_Leave(sender, e);
 			string text = C1TextBox_kensa_time.Text.Trim();
 			if (text == "")
 			{
@@ -583,7 +583,7 @@ namespace EvviZo
 
 		private void WW(object sender, EventArgs e)
 		{
-			global::w.e.ChangeControlBackColor_Enter(sender, e);
+			global::w.EtcFunction.ChangeControlBackColor_Enter(sender, e);
 			C1TextBox_kensa_time.SelectAll();
 		}
 
@@ -881,7 +881,7 @@ namespace EvviZo
 				return "";
 			}
 			DateTime day = Information.IsDate(kensa_date) ? Conversions.ToDate(kensa_date) : DateTime.Today;
-			string[] age = global::w.e.GetAgeAndMonth(Conversions.ToDate(birth), day);
+			string[] age = global::w.EtcFunction.GetAgeAndMonth(Conversions.ToDate(birth), day);
 			if (age[0] == "")
 			{
 				return "";

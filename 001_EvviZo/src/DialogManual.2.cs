@@ -11,7 +11,7 @@ namespace EvviZo
 		// folder); each sub-folder opens with a heading row that cannot be selected (localvdi).
 		private void DialogManual_Load(object sender, EventArgs e)
 		{
-			lbl_warn_none_pdf.Visible = !global::w.e.IsExistPdf();
+			lbl_warn_none_pdf.Visible = !global::w.EtcFunction.IsExistPdf();
 			c1fg.Cols.Count = 2;
 			c1fg.Cols.Fixed = 0;
 			c1fg.Rows.Count = 1;

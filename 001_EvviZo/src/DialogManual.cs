@@ -89,7 +89,7 @@ namespace EvviZo
 
 		private void openManual(string filepath)
 		{
-			if (!global::w.e.IsExistPdf())
+			if (!global::w.EtcFunction.IsExistPdf())
 			{
 				MessageBox.Show(kk.awjy());
 			}

@@ -1110,7 +1110,7 @@ namespace EvviZo
         {
             this.replace_zero_number(sender, e);
             string custNo = this.tbx_custnumber_new.Text.Trim();
-            this.is_split_allow = Versioned.IsNumeric(custNo) && !global::w.e.ExistsCustNo(custNo);
+            this.is_split_allow = Versioned.IsNumeric(custNo) && !global::w.EtcFunction.ExistsCustNo(custNo);
             this.customer_no_splitdest = custNo;
             this.LblCustnumber4.Text = custNo;
             this.LblKartenumberNewSplit.Text = custNo + "-1";

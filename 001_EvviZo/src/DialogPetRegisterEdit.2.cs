@@ -2049,7 +2049,7 @@ namespace EvviZo
 
 		private bool IsPetNameSizeOk()
 		{
-			return global::w.e.GetByteSizeFromString(this.tbx_petname.Text) <= 40;
+			return global::w.EtcFunction.GetByteSizeFromString(this.tbx_petname.Text) <= 40;
 		}
 
 		private void ClearEditData()
@@ -2072,7 +2072,7 @@ namespace EvviZo
 			if (File.Exists(path))
 			{
 				this.m_faceimage_filepath = path;
-				this.pbx_face.Image = global::w.e.CreateImage(path);
+				this.pbx_face.Image = global::w.EtcFunction.CreateImage(path);
 				this.grpbox_face.Visible = true;
 			}
 		}

@@ -118,26 +118,26 @@ namespace EvviZo
 		{
 			// The notice is stored in a shared static slot so CloseNotice can find it; Activate
 			// returns focus to this dialog after the notice is shown.
-			global::w.e.frm_notice = new FormNotice(message);
-			global::w.e.frm_notice.Show();
+			global::w.EtcFunction.frm_notice = new FormNotice(message);
+			global::w.EtcFunction.frm_notice.Show();
 			Activate();
 		}
 
 		private void ShowNotice(string message, Point location)
 		{
-			global::w.e.frm_notice = new FormNotice(message, location);
-			global::w.e.frm_notice.Show();
+			global::w.EtcFunction.frm_notice = new FormNotice(message, location);
+			global::w.EtcFunction.frm_notice.Show();
 			Activate();
 		}
 
 		private void CloseNotice()
 		{
 			// Close, Dispose and then null, so calling this a second time does nothing.
-			if (global::w.e.frm_notice != null)
+			if (global::w.EtcFunction.frm_notice != null)
 			{
-				global::w.e.frm_notice.Close();
-				global::w.e.frm_notice.Dispose();
-				global::w.e.frm_notice = null;
+				global::w.EtcFunction.frm_notice.Close();
+				global::w.EtcFunction.frm_notice.Dispose();
+				global::w.EtcFunction.frm_notice = null;
 			}
 		}
 
@@ -416,7 +416,7 @@ namespace EvviZo
 		private void btn_face_regisit_Click(object sender, EventArgs e)
 		{
 			// The license check runs before the image editor is launched.
-			global::w.e.CheckLicense(true);
+			global::w.EtcFunction.CheckLicense(true);
 			// Starting the external editor blocks the UI thread in WaitForExit; the Idle handler
 			// is hooked first so that it runs once the editor exits.
 			m_proc = new Process();
@@ -614,7 +614,7 @@ namespace EvviZo
 			}
 			if (!result)
 			{
-				global::w.e.ә.BlinkLabels(labels.ToArray());
+				global::w.EtcFunction.ә.BlinkLabels(labels.ToArray());
 			}
 			return result;
 		}
@@ -652,7 +652,7 @@ namespace EvviZo
 				// The old image is disposed before a new one replaces it so each hover change does
 				// not leak a GDI image.
 				pictureBox.Image.Dispose();
-				pictureBox.Image = (Image)global::w.e.GetImageOpacityChanged(My.Resources.Resources.icon_word, 1f);
+				pictureBox.Image = (Image)global::w.EtcFunction.GetImageOpacityChanged(My.Resources.Resources.icon_word, 1f);
 			}
 		}
 
@@ -662,7 +662,7 @@ namespace EvviZo
 			if (pictureBox.Image != null && pictureBox.Enabled)
 			{
 				pictureBox.Image.Dispose();
-				pictureBox.Image = (Image)global::w.e.GetImageOpacityChanged(My.Resources.Resources.icon_word, 0.85f);
+				pictureBox.Image = (Image)global::w.EtcFunction.GetImageOpacityChanged(My.Resources.Resources.icon_word, 0.85f);
 			}
 		}
 
@@ -672,7 +672,7 @@ namespace EvviZo
 			if (pictureBox.Image != null && pictureBox.Enabled)
 			{
 				pictureBox.Image.Dispose();
-				pictureBox.Image = (Image)global::w.e.GetImageOpacityChanged(My.Resources.Resources.icon_excel, 1f);
+				pictureBox.Image = (Image)global::w.EtcFunction.GetImageOpacityChanged(My.Resources.Resources.icon_excel, 1f);
 			}
 		}
 
@@ -682,7 +682,7 @@ namespace EvviZo
 			if (pictureBox.Image != null && pictureBox.Enabled)
 			{
 				pictureBox.Image.Dispose();
-				pictureBox.Image = (Image)global::w.e.GetImageOpacityChanged(My.Resources.Resources.icon_excel, 0.85f);
+				pictureBox.Image = (Image)global::w.EtcFunction.GetImageOpacityChanged(My.Resources.Resources.icon_excel, 0.85f);
 			}
 		}
 
@@ -917,14 +917,14 @@ namespace EvviZo
 			{
 				// Registration is allowed only when the id check passes; otherwise one of two
 				// messages is chosen by kind, and any exception also blocks registration.
-				if (global::w.e.g(id))
+				if (global::w.EtcFunction.g(id))
 				{
 					result = true;
 				}
 				else
 				{
 					result = false;
-					if (global::w.e.xim(kind))
+					if (global::w.EtcFunction.xim(kind))
 					{
 						MessageBox.Show((string)global::g.kk.akym(), "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					}

@@ -391,11 +391,11 @@ namespace EvviZo
 		// 保存済みのプリンタ設定 (SavePrintSetting が書いたもの)。無ければ既定のプリンタ
 		private void LoadPrintSetting()
 		{
-			printername_new = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
-			name_papersize = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_PAPERNAME, name_papersize);
-			string_idx = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_LANDSCAPE, string_idx);
-			m_pp_kbn = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_SOURCENAME, m_pp_kbn);
-			string_source = global::w.e.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_COLOR, string_source);
+			printername_new = global::w.EtcFunction.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			name_papersize = global::w.EtcFunction.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_PAPERNAME, name_papersize);
+			string_idx = global::w.EtcFunction.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_LANDSCAPE, string_idx);
+			m_pp_kbn = global::w.EtcFunction.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_SOURCENAME, m_pp_kbn);
+			string_source = global::w.EtcFunction.GetRegValue(print_setting_key, GlobalDefine.REG_NAME_COLOR, string_source);
 			ShowPrintSetting();
 		}
 

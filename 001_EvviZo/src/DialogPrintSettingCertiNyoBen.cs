@@ -11,7 +11,7 @@ using C1.C1Report;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using EvviZo;
-using Common = w.e;
+using Common = w.EtcFunction;
 
 namespace EvviZo
 {

@@ -49,7 +49,7 @@ namespace EvviZo
             cbx_deposit_contain_excl_del.Checked = m_is_exclude;
 
             string regname = m_mode != BYMONTH || m_spreadsheet_name == Consts.CAPTION_SPREADSHEET ? Consts.REG_KEY_SPREADSHEET : Consts.REG_KEY_SPREADSHEET_LANDSCAPE;
-            m_printer_name = global::w.e.GetRegValue(regname, Consts.REG_NAME_PRINTERNAME, "");
+            m_printer_name = global::w.EtcFunction.GetRegValue(regname, Consts.REG_NAME_PRINTERNAME, "");
             if (m_printer_name == "")
             {
                 m_printer_name = new PrinterSettings().PrinterName;
@@ -57,11 +57,11 @@ namespace EvviZo
             }
             else
             {
-                m_paper_name = global::w.e.GetRegValue(regname, Consts.REG_NAME_PAPERNAME, "");
-                m_landscape = global::w.e.GetRegValue(regname, Consts.REG_NAME_LANDSCAPE, m_landscape);
-                m_source_name = global::w.e.GetRegValue(regname, Consts.REG_NAME_SOURCENAME, "");
-                m_color = global::w.e.GetRegValue(regname, Consts.REG_NAME_COLOR, m_color);
-                string[] size = global::w.e.GetRegValue(regname, Consts.REG_NAME_PAPERSIZE, "").Split(Consts.SIZE_SEPARATOR.ToCharArray());
+                m_paper_name = global::w.EtcFunction.GetRegValue(regname, Consts.REG_NAME_PAPERNAME, "");
+                m_landscape = global::w.EtcFunction.GetRegValue(regname, Consts.REG_NAME_LANDSCAPE, m_landscape);
+                m_source_name = global::w.EtcFunction.GetRegValue(regname, Consts.REG_NAME_SOURCENAME, "");
+                m_color = global::w.EtcFunction.GetRegValue(regname, Consts.REG_NAME_COLOR, m_color);
+                string[] size = global::w.EtcFunction.GetRegValue(regname, Consts.REG_NAME_PAPERSIZE, "").Split(Consts.SIZE_SEPARATOR.ToCharArray());
                 if (size.Length == 2 && Versioned.IsNumeric(size[0]) && Versioned.IsNumeric(size[1]))
                 {
                     m_paper_width = Conversions.ToInteger(size[0]);
@@ -173,7 +173,7 @@ namespace EvviZo
             {
                 return;
             }
-            if (global::w.e.a(tbx.Text, ref err))
+            if (global::w.EtcFunction.a(tbx.Text, ref err))
             {
                 tbx.Text = Conversions.ToDate(tbx.Text).ToString("yyyy/MM/dd");
             }

@@ -618,7 +618,7 @@ namespace EvviZo
 					// or a failed save leaves the displayed data as it was.
 					if (UpdateHosp(ds) == true)
 					{
-						global::w.e.ShowNotice(ds.pet_name + (string)global::g.kk.agqm());
+						global::w.EtcFunction.ShowNotice(ds.pet_name + (string)global::g.kk.agqm());
 						LoadHistory();
 						ShowHistory();
 					}

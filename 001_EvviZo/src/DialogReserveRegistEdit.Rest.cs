@@ -142,7 +142,7 @@ namespace EvviZo
 		// A karte number is digits and the hyphen.
 		private void tbx_karte_no_Leave(object sender, EventArgs e)
 		{
-			tbx_karte_no.ForeColor = (tbx_karte_no.Text == "" || global::w.e.IsValidKarteNo(tbx_karte_no.Text)) ? Color.Black : Color.Red;
+			tbx_karte_no.ForeColor = (tbx_karte_no.Text == "" || global::w.EtcFunction.IsValidKarteNo(tbx_karte_no.Text)) ? Color.Black : Color.Red;
 		}
 
 		private void tbx_karte_no_KeyUp(object sender, KeyEventArgs e)

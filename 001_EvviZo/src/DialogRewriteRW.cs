@@ -466,7 +466,7 @@ namespace EvviZo
 			v.sBln_DLLActiveFlag = false;
 			lbl_cleaning_status.Text = (string)kk.auqt();
 			lbl_cleaning_status.Update();
-			w.e.Sleep(500L);
+			w.EtcFunction.Sleep(500L);
 
 			ag.xju();
 
@@ -486,7 +486,7 @@ namespace EvviZo
 				v.sBln_DLLActiveFlag = true;
 				lbl_cleaning_status.Text = (string)kk.auqv();
 				lbl_cleaning_status.Update();
-				w.e.Sleep(200L);
+				w.EtcFunction.Sleep(200L);
 
 				intRet = v.CRWSetCommunicateRetry(v.ComParaRW.ComRetry);
 				if (intRet != 0)
@@ -497,7 +497,7 @@ namespace EvviZo
 				{
 					lbl_cleaning_status.Text = (string)kk.auqw();
 					lbl_cleaning_status.Update();
-					w.e.Sleep(200L);
+					w.EtcFunction.Sleep(200L);
 
 					intRet = v.CRWLInitialize2(ref RSP[0], 49, 49);
 					if (intRet != 0)
@@ -537,7 +537,7 @@ namespace EvviZo
 						{
 							lbl_cleaning_status.Text = (string)kk.auqy();
 							lbl_cleaning_status.Update();
-							w.e.Sleep(200L);
+							w.EtcFunction.Sleep(200L);
 
 							intRet = v.CRWLSetPrint2(ref RSP[0], bPrint, 48, 49, 48);
 							if (intRet != 0)
@@ -552,7 +552,7 @@ namespace EvviZo
 							{
 								lbl_cleaning_status.Text = (string)kk.aura();
 								lbl_cleaning_status.Update();
-								w.e.Sleep(200L);
+								w.EtcFunction.Sleep(200L);
 
 								// checked throws OverflowException if the configured retry count
 								// is outside 0 to 255.

@@ -160,7 +160,7 @@ namespace EvviZo
             int ret = global::w.v.setInitReWriteABS();
             if (!global::w.v.sBln_RWInitFlag)
             {
-                this.lbl_status.Text = Conversions.ToString(global::w.e.xfx(ret));
+                this.lbl_status.Text = Conversions.ToString(global::w.EtcFunction.xfx(ret));
             }
         }
 

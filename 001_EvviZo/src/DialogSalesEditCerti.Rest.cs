@@ -11,7 +11,7 @@ namespace EvviZo
 		{
 			internal static bool IsExistPdf()
 			{
-				return global::w.e.IsExistPdf();
+				return global::w.EtcFunction.IsExistPdf();
 			}
 		}
 

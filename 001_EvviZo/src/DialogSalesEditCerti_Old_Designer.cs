@@ -9,7 +9,7 @@ using System.IO;
 using System.Windows.Forms;
 using System.Runtime.CompilerServices;
 using Resources = EvviZo.My.Resources.Resources;
-using Utility = w.e;
+using Utility = w.EtcFunction;
 using AppCommon = w.ac;
 namespace EvviZo
 {

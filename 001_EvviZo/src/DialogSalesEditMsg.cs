@@ -8,7 +8,7 @@ using System.Drawing.Drawing2D;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
-using CommonTools = w.e;
+using CommonTools = w.EtcFunction;
 using AppConfig = w.ac;
 
 namespace EvviZo

@@ -6,7 +6,7 @@ namespace EvviZo
 {
   public partial class DialogSpecLock
   {
-    // The name w.e uses for m_is_lock_open.
+    // The name w.EtcFunction uses for m_is_lock_open.
     internal bool itw
     {
       get

@@ -99,7 +99,7 @@ namespace EvviZo
         {
             // The limit is measured in bytes, not characters, so wide characters use up
             // MAX_TABOO_NAMESIZE (40) faster than the visible length suggests.
-            int cnt = global::w.e.GetByteSizeFromString(tbx.Text);
+            int cnt = global::w.EtcFunction.GetByteSizeFromString(tbx.Text);
             // Exactly 40 bytes passes, and an empty box counts as 0 and also passes.
             var ret = (cnt <= MAX_TABOO_NAMESIZE);
             return ret;

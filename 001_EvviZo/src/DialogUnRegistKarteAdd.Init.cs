@@ -163,7 +163,7 @@ namespace EvviZo
 
 		private void tbx_pet_name_TextChanged(object sender, EventArgs e)
 		{
-			lbl_warn_petnamesize.Visible = global::w.e.GetByteSizeFromString(tbx_pet_name.Text) > global::w.ac.MAX_PETNAME;
+			lbl_warn_petnamesize.Visible = global::w.EtcFunction.GetByteSizeFromString(tbx_pet_name.Text) > global::w.ac.MAX_PETNAME;
 		}
 
 		// 警告は入力が長すぎるときだけ出す。種類は登録済みの動物種類から選ぶ
@@ -177,7 +177,7 @@ namespace EvviZo
 		// The owner's family and first name together fit the customer name column.
 		private bool is_validated_custname()
 		{
-			return global::w.e.GetByteSizeFromString(tbx_custname_family.Text + tbx_custname_first.Text) <= global::w.ac.MAX_CUSTNAME;
+			return global::w.EtcFunction.GetByteSizeFromString(tbx_custname_family.Text + tbx_custname_first.Text) <= global::w.ac.MAX_CUSTNAME;
 		}
 	}
 }

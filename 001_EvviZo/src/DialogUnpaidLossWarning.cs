@@ -36,7 +36,7 @@ namespace EvviZo
         {
             // Without a valid license the dialog stays open, so the record cannot be closed while
             // bills are unpaid.
-            if (!global::w.e.CheckLicense(true))
+            if (!global::w.EtcFunction.CheckLicense(true))
             {
                 return;
             }

@@ -9,22 +9,22 @@ namespace EvviZo
 {
     public partial class DialogUtilitySelect
     {
-        // The helpers this dialog calls CommonModule are w.e's (EvviZo.CommonModule is another class).
+        // The helpers this dialog calls CommonModule are w.EtcFunction's (EvviZo.CommonModule is another class).
         private static class CommonModule
         {
             internal static void PrepareExternalRun()
             {
-                global::w.e.PrepareExternalRun();
+                global::w.EtcFunction.PrepareExternalRun();
             }
 
             internal static bool RunExternal(string path)
             {
-                return global::w.e.RunExternal(path);
+                return global::w.EtcFunction.RunExternal(path);
             }
 
             internal static void Sleep(long ms)
             {
-                global::w.e.Sleep(ms);
+                global::w.EtcFunction.Sleep(ms);
             }
         }
 

@@ -256,7 +256,7 @@ namespace EvviZo
             for (long no = Math.Max(start, 1); lbx_blank_customer_no.Items.Count < 20 && no.ToString().Length <= digit; no++)
             {
                 string custNo = no.ToString().PadLeft(digit, '0');
-                if (!global::w.e.ExistsCustNo(custNo))
+                if (!global::w.EtcFunction.ExistsCustNo(custNo))
                 {
                     lbx_blank_customer_no.Items.Add(custNo);
                 }

@@ -123,11 +123,11 @@ namespace EvviZo
 			label.SendToBack();
 			if (is_bottomup)
 			{
-				global::w.e.SetAnimationBottomUp(this, 80);
+				global::w.EtcFunction.SetAnimationBottomUp(this, 80);
 			}
 			else
 			{
-				global::w.e.SetAnimation(this, 80);
+				global::w.EtcFunction.SetAnimation(this, 80);
 			}
 		}
 

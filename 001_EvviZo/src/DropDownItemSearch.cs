@@ -52,11 +52,11 @@ namespace EvviZo
 				// lbl_empty is never assigned in this class, so this line needs it to be set
 				// elsewhere or it will throw.
 				Top = checked(Top - (lbl_empty.Height - 2));
-				global::w.e.SetAnimationBottomUp(this, 80);
+				global::w.EtcFunction.SetAnimationBottomUp(this, 80);
 			}
 			else
 			{
-				global::w.e.SetAnimation(this, 80);
+				global::w.EtcFunction.SetAnimation(this, 80);
 			}
 		}
 

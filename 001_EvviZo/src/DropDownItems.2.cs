@@ -31,7 +31,7 @@ namespace EvviZo
 			{
 				list_height = Height;
 			}
-			global::w.e.SetAnimation(this, 40);
+			global::w.EtcFunction.SetAnimation(this, 40);
 		}
 
 		private void Timer1_Tick(object sender, EventArgs e)

@@ -149,7 +149,7 @@ namespace EvviZo
             // Sent to back so it never covers the row labels or takes their clicks.
             label1.SendToBack();
 
-            global::w.e.SetAnimation(this, 40); //アニメーション効果を設定する
+            global::w.EtcFunction.SetAnimation(this, 40); //アニメーション効果を設定する
 
         }
 

@@ -64,7 +64,7 @@ namespace EvviZo
         private void zd(object sender, EventArgs e)
         {
             Location = _startpos;
-            global::w.e.SetAnimation(this, 40);
+            global::w.EtcFunction.SetAnimation(this, 40);
         }
 
         private void eP(object sender, EventArgs e)

@@ -65,7 +65,7 @@ namespace EvviZo
         private void zG(object sender, EventArgs e)
         {
             Location = _startpos;
-            global::w.e.SetAnimation(this, 40);
+            global::w.EtcFunction.SetAnimation(this, 40);
         }
 
         private void eP(object sender, EventArgs e)

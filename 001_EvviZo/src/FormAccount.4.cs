@@ -1182,7 +1182,7 @@ namespace EvviZo
             global::w.ag.LoadInsInfo();
             global::w.ag.LoadInsPlan();
             global::w.ag.O();
-            global::w.e.c();
+            global::w.EtcFunction.c();
             global::w.ag.L();
             wmv();
             // LoadInsInfo and LoadInsPlan run a second time here, after wmv(). The second run
@@ -1212,11 +1212,11 @@ namespace EvviZo
 
         private void ReturnToHome(object sender, EventArgs e)
         {
-            // w.e.b() always runs. w.e.d() follows only when w.e.xhn() reports true.
-            global::w.e.b();
-            if (global::w.e.xhn())
+            // w.EtcFunction.b() always runs. w.EtcFunction.d() follows only when w.EtcFunction.xhn() reports true.
+            global::w.EtcFunction.b();
+            if (global::w.EtcFunction.xhn())
             {
-                global::w.e.d();
+                global::w.EtcFunction.d();
             }
 
             // kup is cleared before the form hides, so it does not carry over into the home
@@ -1246,7 +1246,7 @@ namespace EvviZo
             }
 
             // This step runs only after the check above has passed, or when kum is not 1.
-            global::w.e.h();
+            global::w.EtcFunction.h();
             global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
             RaiseFormHiding(sender, e);
         }

@@ -503,9 +503,9 @@ using System.Drawing.Imaging;
 			System.Windows.Forms.TextBox editTb = ctl.Editor as System.Windows.Forms.TextBox;
 			// KeyPressEdit only checks typed keys. This trims text that arrives by other means,
 			// such as a paste, back to 60 bytes.
-			if (editTb != null && w.e.GetByteSizeFromString(editTb.Text) > 60)
+			if (editTb != null && w.EtcFunction.GetByteSizeFromString(editTb.Text) > 60)
 			{
-				editTb.Text = w.e.GetLeftBString(editTb.Text, 60);
+				editTb.Text = w.EtcFunction.GetLeftBString(editTb.Text, 60);
 			}
 		}
 		/// <summary>

@@ -80,7 +80,7 @@ namespace EvviZo
 					}
 					else if (Operators.CompareString(name, (string)global::g.kk.zcl(), false) == 0)
 					{
-						switch (global::w.e.xet())
+						switch (global::w.EtcFunction.xet())
 						{
 							case global::w.ac.ProductType.Light:
 							case global::w.ac.ProductType.Standard:
@@ -153,7 +153,7 @@ namespace EvviZo
 
 		private decimal AdjustByProductType(decimal amount)
 		{
-			switch (global::w.e.xet())
+			switch (global::w.EtcFunction.xet())
 			{
 				case global::w.ac.ProductType.Light:
 				case global::w.ac.ProductType.Standard:
@@ -532,33 +532,33 @@ namespace EvviZo
 			{
 				string[] array = new string[7]
 				{
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num2)),
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num2)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num4)),
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num4)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num3)),
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num3)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num5))
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num5))
 				};
 				result = string.Concat(array);
 			}
 			else if (num <= num4)
 			{
-				result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num2)) + (string)global::g.kk.zec();
+				result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num2)) + (string)global::g.kk.zec();
 			}
 			else if (num <= num3)
 			{
-				result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num2)) + (string)global::g.kk.zed() + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num4)) + (string)global::g.kk.zee();
+				result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num2)) + (string)global::g.kk.zed() + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num4)) + (string)global::g.kk.zee();
 			}
 			else if (num <= num5)
 			{
 				string[] array = new string[6]
 				{
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num2)),
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num2)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num4)),
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num4)),
 				(string)global::g.kk.zae(),
-				Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, num3)),
+				Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, num3)),
 				(string)global::g.kk.zee()
 				};
 				result = string.Concat(array);
@@ -579,9 +579,9 @@ namespace EvviZo
 					if (array.Length > 0)
 					{
 						string value = Conversions.ToString(array[0][(string)global::g.kk.yxx()]);
-						if (!global::w.e.a(value, visitorId))
+						if (!global::w.EtcFunction.a(value, visitorId))
 						{
-							global::w.e.x();
+							global::w.EtcFunction.x();
 							__n7902699be42c8a8e46fbbb45(true);
 							flag = false;
 						}

@@ -88,7 +88,7 @@ namespace EvviZo
 			if (specNumber != -1 && kwg.ContainsKey(specNumber))
 			{
 				//??????????
-				switch (global::w.e.xet())
+				switch (global::w.EtcFunction.xet())
 				{
 					case ac.ProductType.Standard:
 					case ac.ProductType.Premium:
@@ -97,10 +97,10 @@ namespace EvviZo
 						string original_time_stamp = kwg[specNumber];
 
 						//???????????
-						if (!global::w.e.a(original_time_stamp, specNumber))
+						if (!global::w.EtcFunction.a(original_time_stamp, specNumber))
 						{
 							//???????????
-							global::w.e.x();
+							global::w.EtcFunction.x();
 							//??????????
 							__n7902699be42c8a8e46fbbb45((true));
 							//?????????
@@ -312,7 +312,7 @@ namespace EvviZo
 				return;
 
 			//?????????
-			global::w.e.xhr(sSndValue);
+			global::w.EtcFunction.xhr(sSndValue);
 			//?--->loc???
 			J(sSndValue);
 		}
@@ -330,12 +330,12 @@ namespace EvviZo
 				Color Col2 = Color.Black;
 				//????
 				//loc????????????
-				if (global::w.e.xhn())
+				if (global::w.EtcFunction.xhn())
 				{
 					//???????????
 					//????????????
 
-					string[] s = Strings.Split(global::w.e.GetRegValue((string)ks.aaxx(), (string)ks.aayb(), (string)ks.aayc()), (string)ks.ypl(), -1, CompareMethod.Binary);
+					string[] s = Strings.Split(global::w.EtcFunction.GetRegValue((string)ks.aaxx(), (string)ks.aayb(), (string)ks.aayc()), (string)ks.ypl(), -1, CompareMethod.Binary);
 					if (s.Length >= 5)
 					{
 						try
@@ -380,7 +380,7 @@ namespace EvviZo
 		{
 			bool result = false;
 
-			switch (global::w.e.xet())
+			switch (global::w.EtcFunction.xet())
 			{
 				case ac.ProductType.Light:
 				case ac.ProductType.Standard:

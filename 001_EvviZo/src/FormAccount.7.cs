@@ -85,7 +85,7 @@ namespace EvviZo
             // All insurance fields are reset to defaults before the screen is refreshed, so values
             // from the previous claim do not carry over.
             v();
-            global::w.e.ShowNotice((string)g.kk.arzo(), this);
+            global::w.EtcFunction.ShowNotice((string)g.kk.arzo(), this);
             this.a(kuc.mf, true);
             h(false);
             j(counts);
@@ -202,15 +202,15 @@ namespace EvviZo
             // then the default notice.
             if (dlg_.gcw == DialogPrintSettingBillReceipt.PrintMode.Deposit)
             {
-                global::w.e.ShowNotice((string)g.kk.arxr());
+                global::w.EtcFunction.ShowNotice((string)g.kk.arxr());
             }
             else if (global::w.ag.xkq())
             {
-                global::w.e.ShowNotice((string)g.kk.arxk());
+                global::w.EtcFunction.ShowNotice((string)g.kk.arxk());
             }
             else
             {
-                global::w.e.ShowNotice((string)g.kk.arwt());
+                global::w.EtcFunction.ShowNotice((string)g.kk.arwt());
             }
             this.Cursor = Cursors.Default;
         }
@@ -262,7 +262,7 @@ namespace EvviZo
             var textBox2_ = (TextBox)sender;
             var strErrMsg_ = "";
 
-            if (global::w.e.a(textBox2_.Text, ref strErrMsg_))
+            if (global::w.EtcFunction.a(textBox2_.Text, ref strErrMsg_))
             {
                 var tempVar = textBox2_;
                 DateTime date_ = Conversions.ToDate(textBox2_.Text);
@@ -385,7 +385,7 @@ namespace EvviZo
         {
             var textBox5_ = (TextBox)sender;
             var strErrMsg_ = "";
-            if (global::w.e.a(textBox5_.Text, ref strErrMsg_))
+            if (global::w.EtcFunction.a(textBox5_.Text, ref strErrMsg_))
             {
                 var tempVar = textBox5_;
                 DateTime date_ = Conversions.ToDate(textBox5_.Text);
@@ -716,8 +716,8 @@ namespace EvviZo
                 }
             }
 
-            global::w.e.xgp(_view);
-            global::w.e.Q();
+            global::w.EtcFunction.xgp(_view);
+            global::w.EtcFunction.Q();
         }
         private void cb()
         {

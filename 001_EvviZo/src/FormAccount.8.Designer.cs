@@ -146,7 +146,7 @@ namespace EvviZo
             try
             {
                 string text = "";
-                text = e.GetRegValue((string)kk.zac(), ac.wL, "");
+                text = EtcFunction.GetRegValue((string)kk.zac(), ac.wL, "");
                 string[] array = Microsoft.VisualBasic.Strings.Split(text, (string)kk.zae());
                 if (text != "" && array.Length >= 3)
                 {
@@ -187,7 +187,7 @@ namespace EvviZo
                     if (value != null)
                     {
                         string text7 = Conversions.ToString(value);
-                        string path = e.c(text7, text4);
+                        string path = EtcFunction.c(text7, text4);
                         if (File.Exists(path))
                         {
                             result = true;
@@ -283,7 +283,7 @@ namespace EvviZo
                 else
                 {
                     string text4 = Conversions.ToString(value);
-                    string path = e.c(text4, text);
+                    string path = EtcFunction.c(text4, text);
                     if (!File.Exists(path))
                     {
                         MessageBox.Show((string)kk.arqm(), (string)kk.arqn(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
@@ -326,8 +326,8 @@ namespace EvviZo
                     string text2 = settings[3];
                     string s3 = settings[4];
                     string s4 = settings[5];
-                    string p = e.rqs(text);
-                    intPtr = e.xgt(s, p);
+                    string p = EtcFunction.rqs(text);
+                    intPtr = EtcFunction.xgt(s, p);
                     System.Drawing.Printing.PrinterSettings printerSettings = null;
                     if (intPtr == IntPtr.Zero)
                     {
@@ -688,7 +688,7 @@ namespace EvviZo
 
         private bool CheckSetting(int number, string value)
         {
-            return e.xio(number, value);
+            return EtcFunction.xio(number, value);
         }
 
         #endregion

@@ -75,7 +75,7 @@ namespace EvviZo
 		private void btn_ins_setting_Click(object sender, EventArgs e)
 		{
 			string date = _tbx_consultdate.Text;
-			switch (global::w.e.GetInsType(kuf.ins_plancode))
+			switch (global::w.EtcFunction.GetInsType(kuf.ins_plancode))
 			{
 				case global::w.ac.InsuranceType.Anicom:
 					new DialogInsAnicom(kuf, kub, date, date, false).ShowDialog(this);

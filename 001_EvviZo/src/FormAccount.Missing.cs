@@ -691,7 +691,7 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormAccount.GetAccount");
 		}
-		// .7.Designer.cs:317 (after w.e.xhr)
+		// .7.Designer.cs:317 (after w.EtcFunction.xhr)
 		private void J(string p0)
 		{
 			throw new NotSupportedException("FormAccount.J");

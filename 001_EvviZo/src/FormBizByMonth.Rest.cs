@@ -263,7 +263,7 @@ namespace EvviZo
 
         private void btn_output_excel_Click(object sender, EventArgs e)
         {
-            string path = global::w.e.AskSavePath(this, Text + ".xls", "Excel (*.xls)|*.xls");
+            string path = global::w.EtcFunction.AskSavePath(this, Text + ".xls", "Excel (*.xls)|*.xls");
             if (path == "")
             {
                 return;
@@ -287,7 +287,7 @@ namespace EvviZo
 
         private void btn_output_csv_Click(object sender, EventArgs e)
         {
-            string path = global::w.e.AskSavePath(this, Text + ".csv", "CSV (*.csv)|*.csv");
+            string path = global::w.EtcFunction.AskSavePath(this, Text + ".csv", "CSV (*.csv)|*.csv");
             if (path == "")
             {
                 return;
@@ -301,7 +301,7 @@ namespace EvviZo
             {
                 table.Rows.Add(grid_row(c1fg_aggr_list, row));
             }
-            global::w.e.SaveTableAsCsv(table, path);
+            global::w.EtcFunction.SaveTableAsCsv(table, path);
         }
 
         [System.Diagnostics.DebuggerStepThrough()]

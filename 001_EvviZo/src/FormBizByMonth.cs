@@ -344,7 +344,7 @@ namespace EvviZo
         {
             // The mode is changed before FormHiding is raised, so subscribers already see the
             // sales mode when they handle the event.
-            global::w.e.h();
+            global::w.EtcFunction.h();
             global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
             RaiseFormHiding(sender, e);
             HideForm();
@@ -370,7 +370,7 @@ namespace EvviZo
         {
             TextBox tbx = (TextBox)sender;
             string errorMessage = "";
-            if (global::w.e.w(tbx.Text, ref errorMessage))
+            if (global::w.EtcFunction.w(tbx.Text, ref errorMessage))
             {
                 tbx.Text = Conversions.ToDate(tbx.Text).ToString((string)global::g.kk.abna());
                 tbx.SelectionStart = tbx.Text.Length;

@@ -101,7 +101,7 @@ namespace EvviZo
         private void date_leave(TextBox tbx)
         {
             string err = "";
-            if (global::w.e.a(tbx.Text, ref err))
+            if (global::w.EtcFunction.a(tbx.Text, ref err))
             {
                 tbx.Text = Conversions.ToDate(tbx.Text).ToString("yyyy/MM/dd");
             }
@@ -222,19 +222,19 @@ namespace EvviZo
 
         private void btn_output_csv_Click(object sender, EventArgs e)
         {
-            string path = global::w.e.AskSavePath(this, Text + ".csv", "CSV (*.csv)|*.csv");
+            string path = global::w.EtcFunction.AskSavePath(this, Text + ".csv", "CSV (*.csv)|*.csv");
             if (path != "")
             {
-                global::w.e.SaveTableAsCsv(dt, path);
+                global::w.EtcFunction.SaveTableAsCsv(dt, path);
             }
         }
 
         private void btn_output_excel_Click(object sender, EventArgs e)
         {
-            string path = global::w.e.AskSavePath(this, Text + ".xls", "Excel (*.xls)|*.xls");
+            string path = global::w.EtcFunction.AskSavePath(this, Text + ".xls", "Excel (*.xls)|*.xls");
             if (path != "")
             {
-                global::w.e.SaveTableAsXls(dt, path);
+                global::w.EtcFunction.SaveTableAsXls(dt, path);
             }
         }
 

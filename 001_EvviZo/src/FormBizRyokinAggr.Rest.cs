@@ -29,7 +29,7 @@ namespace EvviZo
         // Leaving the screen: the common step, then the host is told.
         private void __btn_back_Click(object sender, EventArgs e)
         {
-            global::w.e.h();
+            global::w.EtcFunction.h();
             FormHidingEventHandler handler = FormHiding;
             if (handler != null)
             {
@@ -193,19 +193,19 @@ namespace EvviZo
 
         private void btn_output_csv_Click(object sender, EventArgs e)
         {
-            string path = global::w.e.AskSavePath(this, Text + ".csv", "CSV (*.csv)|*.csv");
+            string path = global::w.EtcFunction.AskSavePath(this, Text + ".csv", "CSV (*.csv)|*.csv");
             if (path != "")
             {
-                global::w.e.SaveTableAsCsv(result_table(), path);
+                global::w.EtcFunction.SaveTableAsCsv(result_table(), path);
             }
         }
 
         private void btn_output_excel_Click(object sender, EventArgs e)
         {
-            string path = global::w.e.AskSavePath(this, Text + ".xls", "Excel (*.xls)|*.xls");
+            string path = global::w.EtcFunction.AskSavePath(this, Text + ".xls", "Excel (*.xls)|*.xls");
             if (path != "")
             {
-                global::w.e.SaveTableAsXls(result_table(), path);
+                global::w.EtcFunction.SaveTableAsXls(result_table(), path);
             }
         }
 

@@ -71,7 +71,7 @@ namespace EvviZo
 			// フォント
 			Font fontYMD = new Font((string)global::g.kk.ygp(), 13);
 
-			int _width = (int)Math.Round(global::w.e.GetTextPixel(strYMD, fontYMD));
+			int _width = (int)Math.Round(global::w.EtcFunction.GetTextPixel(strYMD, fontYMD));
 			if (_width > 271)
 			{
 				// Each prefix is measured again from the start, so a long string costs one text
@@ -79,7 +79,7 @@ namespace EvviZo
 				for (int i = 0, loopTo = strYMD.Length - 1; i <= loopTo; i++)
 				{
 					string strChk = strYMD.Substring(0, i + 1);
-					_width = (int)Math.Round(global::w.e.GetTextPixel(strChk, fontYMD));
+					_width = (int)Math.Round(global::w.EtcFunction.GetTextPixel(strChk, fontYMD));
 
 					if (_width > 271)
 					{
@@ -131,7 +131,7 @@ namespace EvviZo
 		private void vaccineCertificateSettingToolStripMenuItem1(int vvpCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -165,7 +165,7 @@ namespace EvviZo
 		private void exportConsultCertificate(int vvpCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -186,7 +186,7 @@ namespace EvviZo
 		private void exportMemo_VaccineV2(int vvpCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -302,7 +302,7 @@ namespace EvviZo
 		private void filariaCertificateSettingToolStripMenuItem(int phpCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
 			// muz holds the current code; the pet's filaria records are read again for the lookup
@@ -329,7 +329,7 @@ namespace EvviZo
 		private void exportConsultCertificateFilaria(int phpCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
 			string msgChk = "";
@@ -349,7 +349,7 @@ namespace EvviZo
 		private void exportMemoFilaria(int phpCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true)) { return; }
+			if (!global::w.EtcFunction.CheckLicense(true)) { return; }
 
 			string msgChk = "";
 			if (!this.checkConsultCertificateOutput(FormConsultHistory.ConsultTypeEnum.Fila, phpCode, ref msgChk))
@@ -460,7 +460,7 @@ namespace EvviZo
 		private void exportConsultCertificateNomi(int pinCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -479,7 +479,7 @@ namespace EvviZo
 		private void exportMemoNomi(int pinCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true)) { return; }
+			if (!global::w.EtcFunction.CheckLicense(true)) { return; }
 
 			string msgChk = "";
 			if (!this.checkConsultCertificateOutput(FormConsultHistory.ConsultTypeEnum.Nomi, pinCode, ref msgChk))
@@ -607,7 +607,7 @@ namespace EvviZo
 		private void vaccineCertificateSettingToolStripMenuItem2(int kyCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
 			// mvh holds the current code for willShowKyotuData and the lookup below.
@@ -634,7 +634,7 @@ namespace EvviZo
 		private void exportConsultCertificateKyoken(int kyCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
 			string msgChk = "";
@@ -655,7 +655,7 @@ namespace EvviZo
 		private void exportMemoKyoken(int kyCode)
 		{
 			//ライセンスチェック
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
 			string msgChk = "";

@@ -383,7 +383,7 @@ namespace EvviZo
 
 		private void y8(object sender, global::System.EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

@@ -17,7 +17,7 @@ namespace EvviZo
 		{
 			// The licence check comes first so that no database work is done without a valid
 			// licence.
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -99,7 +99,7 @@ namespace EvviZo
 		/// </summary>
 		private void yn(object NotUsed, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

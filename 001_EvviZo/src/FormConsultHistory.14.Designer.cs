@@ -403,10 +403,10 @@ namespace EvviZo {
 
             try
             {
-                global::w.e.xif(global::g.kk.aguu());
+                global::w.EtcFunction.xif(global::g.kk.aguu());
                 System.Drawing.Printing.PrintDocument document = report.Document;
                 document.PrinterSettings.PrinterName = printerName;
-                devMode = global::w.e.xgt(printerName, devModeKey);
+                devMode = global::w.EtcFunction.xgt(printerName, devModeKey);
 
 
                 if (!(devMode == System.IntPtr.Zero))
@@ -468,18 +468,18 @@ namespace EvviZo {
                     document.PrinterSettings = printerSettings;
                     if ((stopwatch.ElapsedMilliseconds < 3000L))
                     {
-                        global::w.e.Sleep(1000L);
+                        global::w.EtcFunction.Sleep(1000L);
                     }
                 }
                 System.Drawing.Printing.Margins margins = nak(document, report);
                 document.DefaultPageSettings.Margins = margins;
                 document.PrinterSettings.DefaultPageSettings.Margins = margins;
                 document.PrinterSettings.Copies = copies;
-                global::w.e.xif(global::g.kk.aguv());
-                global::w.e.xif(global::g.kk.ahnd());
+                global::w.EtcFunction.xif(global::g.kk.aguv());
+                global::w.EtcFunction.xif(global::g.kk.ahnd());
                 document.Print();
-                global::w.e.xif(global::g.kk.almk());
-                global::w.e.xif(global::g.kk.aoht());
+                global::w.EtcFunction.xif(global::g.kk.almk());
+                global::w.EtcFunction.xif(global::g.kk.aoht());
 
             }
             catch (Exception ex)

@@ -709,7 +709,7 @@ namespace EvviZo
 					// Notes wider than 271 pixels at 13pt in the ygp font are cut back to the
 					// longest prefix that still fits. For example, if the first 20 characters
 					// measure 275 pixels, the first 19 are kept.
-					int num3 = Conversions.ToInteger(Math.Round((double)e.GetTextPixel(text, font)));
+					int num3 = Conversions.ToInteger(Math.Round((double)EtcFunction.GetTextPixel(text, font)));
 					if (num3 > 271)
 					{
 						int num4 = 0;
@@ -727,7 +727,7 @@ namespace EvviZo
 							// limit loses its last character, so the result always fits within 271
 							// pixels.
 							string text3 = text.Substring(0, num6 + 1);
-							num3 = Conversions.ToInteger(Math.Round((double)e.GetTextPixel(text3, font)));
+							num3 = Conversions.ToInteger(Math.Round((double)EtcFunction.GetTextPixel(text3, font)));
 							if (num3 > 271)
 							{
 								text = text3.Substring(0, text3.Length - 1);

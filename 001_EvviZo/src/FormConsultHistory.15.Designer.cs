@@ -112,9 +112,9 @@ namespace EvviZo
                         {
                             if (global::w.ag.xks())
                             {
-                                beforeText = global::w.e.xid(specId);
+                                beforeText = global::w.EtcFunction.xid(specId);
                             }
-                            if (!global::w.e.LockSpec(specId))
+                            if (!global::w.EtcFunction.LockSpec(specId))
                             {
                                 sqlCommand.CommandText = g.aboc() + global::w.ac.TBL_SPEC_LOCK + g.yxq() + Conversions.ToString(specId) + g.yqa();
                                 string lockUser = Conversions.ToString(sqlCommand.ExecuteScalar());
@@ -133,7 +133,7 @@ namespace EvviZo
                                 beforeText = "";
                             }
                             string staffName = "";
-                            string regValue = global::w.e.GetRegValue((string)g.zac(), global::w.ac.od, "");
+                            string regValue = global::w.EtcFunction.GetRegValue((string)g.zac(), global::w.ac.od, "");
                             if (Operators.CompareString(regValue, "", false) != 0)
                             {
                                 staffName = regValue.Substring(regValue.IndexOf(' ')).Trim();
@@ -187,7 +187,7 @@ namespace EvviZo
                 {
                     if (specId != -1)
                     {
-                        global::w.e.UnLockSpec(specId);
+                        global::w.EtcFunction.UnLockSpec(specId);
                     }
                 }
                 if (succeeded && global::w.ag.xks())
@@ -196,8 +196,8 @@ namespace EvviZo
                     {
                         int recordId = mta.w;
                         string recordKey = mta.aao;
-                        afterText = global::w.e.xid(specId);
-                        global::w.e.a(recordId, recordKey, specId, (string)g.aode(), (string)g.aodf(), (string)g.yvs(), beforeText, afterText, 0m);
+                        afterText = global::w.EtcFunction.xid(specId);
+                        global::w.EtcFunction.a(recordId, recordKey, specId, (string)g.aode(), (string)g.aodf(), (string)g.yvs(), beforeText, afterText, 0m);
                     }
                     catch (Exception ex2)
                     {

@@ -442,7 +442,7 @@ namespace EvviZo
 
         private void wl(int hakenIndex)
         {
-            var rcd = global::w.e.CheckLicense(true);
+            var rcd = global::w.EtcFunction.CheckLicense(true);
             if (Conversions.ToBoolean(!rcd))
                 return;
             if (MessageBox.Show(global::g.kk.anow(), global::g.kk.aghz(),
@@ -478,7 +478,7 @@ namespace EvviZo
                             }
                         }
 
-                        global::w.e.ShowNotice(global::g.kk.anoy(), global::a.ab.Forms.MDIParentStart);
+                        global::w.EtcFunction.ShowNotice(global::g.kk.anoy(), global::a.ab.Forms.MDIParentStart);
 
                         // データ取得
                         F(mta.w, Conversions.ToString(dr[global::g.kk.ahbi()]));

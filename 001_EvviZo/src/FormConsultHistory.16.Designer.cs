@@ -5,7 +5,7 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Text;
 using System.Windows.Forms;
-using MedicalCalcu = w.e;
+using MedicalCalcu = w.EtcFunction;
 
 namespace EvviZo
 {

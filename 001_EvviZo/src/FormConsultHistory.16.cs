@@ -612,7 +612,7 @@ namespace EvviZo
         {
             // The print settings open only with a valid license; the flag passed asks the check to
             // report to the user.
-            if (!w.e.CheckLicense(true))
+            if (!w.EtcFunction.CheckLicense(true))
             {
                 return;
             }

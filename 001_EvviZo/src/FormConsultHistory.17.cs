@@ -12,7 +12,7 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Runtime.CompilerServices;
 using EvviZo;
-using modPublic = w.e;
+using modPublic = w.EtcFunction;
 using modPath = w.ag;
 
 namespace EvviZo

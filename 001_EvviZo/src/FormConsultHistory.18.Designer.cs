@@ -294,7 +294,7 @@ namespace EvviZo
             bool irc = true;
             if (cid != -1)
             {
-                switch (Conversions.ToInteger(w.e.xet()))
+                switch (Conversions.ToInteger(w.EtcFunction.xet()))
                 {
                     case 2:
                     case 3:
@@ -303,9 +303,9 @@ namespace EvviZo
                         if (dr.Length > 0)
                         {
                             string mac = Conversions.ToString(dr[0][(string)g.kk.yxx()]);
-                            if (!e.a(mac, cid))
+                            if (!EtcFunction.a(mac, cid))
                             {
-                                e.x();
+                                EtcFunction.x();
                                 LoadSpecData(mta.w);
                                 DispRegDatetime();
 
@@ -357,7 +357,7 @@ namespace EvviZo
             try
             {
                 //他ホストがロックか確認
-                if (e.IsLocking_AnotherUser(specID, My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr))
+                if (EtcFunction.IsLocking_AnotherUser(specID, My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr))
                 {
                     using (SqlDataAdapter da = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(specID), ac.Q))
                     {
@@ -374,7 +374,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    irc = e.LockSpec(specID);
+                    irc = EtcFunction.LockSpec(specID);
                 }
             }
             catch (Exception ex)

@@ -139,7 +139,7 @@ namespace EvviZo
 		private bool CanLockKarte(int Ident, string pid, string orgCid)
 		{
 			bool flag;
-			switch (global::w.e.xet())
+			switch (global::w.EtcFunction.xet())
 			{
 				case global::w.ac.ProductType.Light:
 				case global::w.ac.ProductType.Standard:
@@ -147,21 +147,21 @@ namespace EvviZo
 					break;
 				default:
 					bool flag2 = false;
-					if (global::w.e.a(Ident, pid, orgCid))
+					if (global::w.EtcFunction.a(Ident, pid, orgCid))
 					{
 						flag2 = true;
 					}
 					else
 					{
 						string fac = "";
-						if (global::w.e.a(Ident, pid, orgCid, ref fac))
+						if (global::w.EtcFunction.a(Ident, pid, orgCid, ref fac))
 						{
 							DialogEkarteLock dialogEkarteLock = new DialogEkarteLock(fac, this.mta.c);
 							dialogEkarteLock.ShowDialog(this);
 							if (dialogEkarteLock.but)
 							{
-								global::w.e.xgd(Ident, pid, orgCid);
-								flag2 = global::w.e.w(Ident, pid, orgCid);
+								global::w.EtcFunction.xgd(Ident, pid, orgCid);
+								flag2 = global::w.EtcFunction.w(Ident, pid, orgCid);
 							}
 							else
 							{
@@ -170,7 +170,7 @@ namespace EvviZo
 						}
 						else
 						{
-							flag2 = global::w.e.w(Ident, pid, orgCid);
+							flag2 = global::w.EtcFunction.w(Ident, pid, orgCid);
 						}
 					}
 					flag = flag2;
@@ -308,7 +308,7 @@ namespace EvviZo
 					}
 					if (flag)
 					{
-						value = global::w.e.GetShootDate(path);
+						value = global::w.EtcFunction.GetShootDate(path);
 						DateTime creationTime = System.IO.File.GetCreationTime(path);
 						value2 = creationTime.ToString("yyyyMMdd");
 						Bitmap bitmap = this.wwk(dr);

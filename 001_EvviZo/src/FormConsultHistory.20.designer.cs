@@ -350,21 +350,21 @@ namespace EvviZo
 		private void nbt(object sender, System.EventArgs e)
 		{
 			this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-			global::w.e.StartLinkedApp(this.mta.w);
+			global::w.EtcFunction.StartLinkedApp(this.mta.w);
 			this.Cursor = System.Windows.Forms.Cursors.Default;
 		}
 
 		private void F(object sender, System.Windows.Forms.PreviewKeyDownEventArgs e)
 		{
-			if (e.KeyCode == System.Windows.Forms.Keys.F8 && global::w.e.xet() == global::w.ac.ProductType.Enterprise)
+			if (e.KeyCode == System.Windows.Forms.Keys.F8 && global::w.EtcFunction.xet() == global::w.ac.ProductType.Enterprise)
 			{
-				global::w.e.M();
+				global::w.EtcFunction.M();
 			}
 		}
 
 		private void nbx(object sender, System.EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

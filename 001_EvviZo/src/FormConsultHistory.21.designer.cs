@@ -749,7 +749,7 @@ namespace EvviZo
                         }
                     }
 
-                    global::w.e.x(dialog);
+                    global::w.EtcFunction.x(dialog);
                 }
                 else if (dialog.is_edited)
                 {

@@ -84,7 +84,7 @@ namespace EvviZo
 
 		private void printNyoCertificate_Click(object sender, EventArgs e)
 		{
-			if (!w.e.CheckLicense(true))
+			if (!w.EtcFunction.CheckLicense(true))
 				return;//====================================>>>
 			int iIdx = Convert.ToInt32(((Control)sender).Tag);
 
@@ -108,7 +108,7 @@ namespace EvviZo
 						displayBenCurrent(iRowInd);
 					}
 
-					w.e.x(dlg);
+					w.EtcFunction.x(dlg);
 				}
 			}
 		}
@@ -158,7 +158,7 @@ namespace EvviZo
 
 		private void benExamItem_Click(object sender, EventArgs e)
 		{
-			if (!w.e.CheckLicense(true))
+			if (!w.EtcFunction.CheckLicense(true))
 				return;//====================================>>>
 			Control ctl = (Control)sender;
 			int iIdx = Convert.ToInt32(ctl.Tag);
@@ -191,7 +191,7 @@ namespace EvviZo
 
 		private void printBenCertificate_Click(object sender, EventArgs e)
 		{
-			if (!w.e.CheckLicense(true))
+			if (!w.EtcFunction.CheckLicense(true))
 				return;//====================================>>>
 			int iIdx = Convert.ToInt32(((Control)sender).Tag);
 			DialogPrintSettingCertiNyoBen frm = new DialogPrintSettingCertiNyoBen(1, iIdx);

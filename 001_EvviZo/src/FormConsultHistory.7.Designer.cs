@@ -984,14 +984,14 @@ namespace EvviZo
 
 		private void a(object sender, global::C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
-			bool flag = global::w.e.xhh();
+			bool flag = global::w.EtcFunction.xhh();
 			if (flag)
 			{
-				global::w.e.w(this);
+				global::w.EtcFunction.w(this);
 			}
 			else
 			{
-				global::w.e.h();
+				global::w.EtcFunction.h();
 			}
 		}
 

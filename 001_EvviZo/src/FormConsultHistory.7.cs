@@ -5,7 +5,7 @@ using System.Data;
 using System.Data.SqlClient;
 using System.Text;
 using System.Windows.Forms;
-using Notice = w.e;
+using Notice = w.EtcFunction;
 
 namespace EvviZo
 {

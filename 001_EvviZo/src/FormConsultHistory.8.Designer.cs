@@ -8,7 +8,7 @@ namespace EvviZo
 	{
 		private void VitalEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				frm_vital_edit = new EvviZo.DialogVitalAddEdit(mtc);
@@ -240,7 +240,7 @@ namespace EvviZo
 
 		private void VaccineEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -310,7 +310,7 @@ namespace EvviZo
 
 		private void FilariaEdit_Click(object _param1, System.EventArgs _param2)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				int num = Conversions.ToInteger(
@@ -361,7 +361,7 @@ namespace EvviZo
 
 		private void FilariaShow_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -396,7 +396,7 @@ namespace EvviZo
 
 		private void NomiEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -463,7 +463,7 @@ namespace EvviZo
 					wA(num);
 				}
 
-				global::w.e.x((System.Windows.Forms.Form) dialogKyokenAddEdit);
+				global::w.EtcFunction.x((System.Windows.Forms.Form) dialogKyokenAddEdit);
 			}
 			catch (System.Exception ex)
 			{
@@ -483,7 +483,7 @@ namespace EvviZo
 
 		private void KyokenEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -608,7 +608,7 @@ namespace EvviZo
 
 		private void KyokenShow_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -644,7 +644,7 @@ namespace EvviZo
 							wa(num);
 						}
 
-						global::w.e.x((System.Windows.Forms.Form) dialogFilariaExamAdd);
+						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogFilariaExamAdd);
 					}
 				}
 			}
@@ -652,7 +652,7 @@ namespace EvviZo
 
 		private void FilariaExamEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -689,7 +689,7 @@ namespace EvviZo
 							wc(num);
 						}
 
-						global::w.e.x((System.Windows.Forms.Form) dialogNekoExamAdd);
+						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNekoExamAdd);
 					}
 				}
 			}
@@ -697,7 +697,7 @@ namespace EvviZo
 
 		private void NekoExamEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -725,7 +725,7 @@ namespace EvviZo
 
 		private void KensaEdit_Click(object _p0, System.EventArgs _p1)
 		{
-			bool flag = !global::w.e.CheckLicense(true);
+			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
@@ -737,7 +737,7 @@ namespace EvviZo
 				bool is_edited = frm_kensa_addedit.is_edited;
 				if (is_edited)
 				{
-					global::w.e.ShowNotice((string) kk.anqt());
+					global::w.EtcFunction.ShowNotice((string) kk.anqt());
 				}
 			}
 		}
@@ -766,7 +766,7 @@ namespace EvviZo
 						wQ(num);
 					}
 
-					global::w.e.x((System.Windows.Forms.Form) dialogNyoExamAddEdit);
+					global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNyoExamAddEdit);
 				}
 			}
 		}

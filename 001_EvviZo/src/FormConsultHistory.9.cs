@@ -235,7 +235,7 @@ namespace EvviZo
 
 		private void w9(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -256,7 +256,7 @@ namespace EvviZo
 
 		private void wx(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -363,7 +363,7 @@ namespace EvviZo
 
 		private void wc(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -387,7 +387,7 @@ namespace EvviZo
 
 		private void wF(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -406,7 +406,7 @@ namespace EvviZo
 
 		private void wb(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -477,7 +477,7 @@ namespace EvviZo
 
 		private void wQ(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -494,7 +494,7 @@ namespace EvviZo
 
 		private void wW(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -511,7 +511,7 @@ namespace EvviZo
 
 		private void wh(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -578,7 +578,7 @@ namespace EvviZo
 
 		private void we(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -593,7 +593,7 @@ namespace EvviZo
 
 		private void wv(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -610,7 +610,7 @@ namespace EvviZo
 
 		private void wG(int examId)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

@@ -64,7 +64,7 @@ namespace EvviZo
 					default:
 						return "";
 				}
-				string[] ageAndMonth = global::w.e.GetAgeAndMonth(Conversions.ToDate(dateText));
+				string[] ageAndMonth = global::w.EtcFunction.GetAgeAndMonth(Conversions.ToDate(dateText));
 				if (ageAndMonth[0] == "0") {
 					t = ageAndMonth[1] + "ヶ月";
 				} else {
@@ -247,7 +247,7 @@ namespace EvviZo
 				return;
 			}
 
-			if (global::w.e.xet() == global::w.ac.ProductType.Standard) {
+			if (global::w.EtcFunction.xet() == global::w.ac.ProductType.Standard) {
 				return;
 			}
 

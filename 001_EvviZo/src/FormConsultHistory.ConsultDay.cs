@@ -165,7 +165,7 @@ namespace EvviZo
 		// (nak) and copied into the karte's folder under the name it gets there.
 		private void AddAttachments(ConsultTypeEnum kind)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

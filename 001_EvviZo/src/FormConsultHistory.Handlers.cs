@@ -138,7 +138,7 @@ namespace EvviZo
 		{
 			// Back to the customer screen, which both openers of the karte (reception, customer
 			// screen) set to the karte's customer.
-			global::w.e.BeforeModeChange();
+			global::w.EtcFunction.BeforeModeChange();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			zR(sender, e);
 		}
@@ -147,7 +147,7 @@ namespace EvviZo
 		{
 			// The pet's visits and hospitalizations, with their edit, in their dialog; the ward list
 			// is read again after it.
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -205,7 +205,7 @@ namespace EvviZo
 		{
 			// Deletes the chosen hospitalization (its first column is its id).
 			System.Data.DataRow row = SelectedListRow(GrdByoto);
-			if (row == null || !global::w.e.CheckLicense(true))
+			if (row == null || !global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -236,7 +236,7 @@ namespace EvviZo
 		{
 			// The treatment and prescription of the consult of the chosen row, in their dialog.
 			System.Data.DataRow row = SelectedListRow(GrdRep);
-			if (row == null || !global::w.e.CheckLicense(true))
+			if (row == null || !global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -253,7 +253,7 @@ namespace EvviZo
 		{
 			// The SOAP of the chosen row, in its dialog.
 			System.Data.DataRow row = SelectedListRow(GrdSoap);
-			if (row == null || !global::w.e.CheckLicense(true))
+			if (row == null || !global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -305,7 +305,7 @@ namespace EvviZo
 		{
 			// Deletes the treatment and prescription of the consult of the chosen row.
 			System.Data.DataRow row = SelectedListRow(GrdRep);
-			if (row == null || !global::w.e.CheckLicense(true))
+			if (row == null || !global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -425,7 +425,7 @@ namespace EvviZo
 
 		private void addConsultButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -576,7 +576,7 @@ namespace EvviZo
 		{
 			// The comment (consultation record) of the day shown, beside the comment panel: edited
 			// when the day has one, else added.
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -601,7 +601,7 @@ namespace EvviZo
 		private void ekarteAddConsultButton_Click(object sender, EventArgs e)
 		{
 			// The day shown has no consult yet: it gets one.
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -610,7 +610,7 @@ namespace EvviZo
 
 		private void ekarteAddConsultTodayButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -660,7 +660,7 @@ namespace EvviZo
 		private void ekarteConsultHistoryAddSelectDateButton_Click(object sender, EventArgs e)
 		{
 			// A consult on a day chosen from the calendar.
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -746,7 +746,7 @@ namespace EvviZo
 
 		private void ekarteMedRecAddButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -760,7 +760,7 @@ namespace EvviZo
 
 		private void ekarteMemoAddButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -779,7 +779,7 @@ namespace EvviZo
 
 		private void ekarteSchemaAddButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -792,7 +792,7 @@ namespace EvviZo
 
 		private void ekarteSoapAddButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -808,7 +808,7 @@ namespace EvviZo
 		{
 			// The items of the consult shown go onto the pet's spec (SaveSpec asks about another
 			// PC's lock itself).
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -830,7 +830,7 @@ namespace EvviZo
 		{
 			// The chosen spec opens in the karte's account dialog.
 			int specId = SelectedSpecId();
-			if (specId == -1 || !global::w.e.CheckLicense(true))
+			if (specId == -1 || !global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -866,7 +866,7 @@ namespace EvviZo
 		private void ekarteTreatAddButton_Click(object sender, EventArgs e)
 		{
 			// The dialog finds or makes the consult of the day itself (consult id -1).
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1142,7 +1142,7 @@ namespace EvviZo
 
 		private void nyEditButton_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1576,7 +1576,7 @@ namespace EvviZo
 		private void BDelete_Click(object sender, EventArgs e)
 		{
 			// Deletes the consult of the day shown, after its own confirmation.
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

@@ -867,7 +867,7 @@ namespace EvviZo
 		// exams' links open theirs (wQ, we)
 		private void u(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -952,7 +952,7 @@ namespace EvviZo
 		// .15.cs:142, .8.Designer.cs:644, .9.cs:215
 		private void wa(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1017,7 +1017,7 @@ namespace EvviZo
 		// day is read again once it is saved, as the SOAP entry does
 		private void wi(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1067,7 +1067,7 @@ namespace EvviZo
 		// .15.cs:588: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
 		private void wm(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

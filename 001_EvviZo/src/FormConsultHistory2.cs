@@ -192,7 +192,7 @@ namespace EvviZo {
         /// バイタル情報を編集画面で編集し、データベースに保存します。
         /// </summary>
         private void EditVitalSign(global::System.Int32 historyId) {
-            if (!global::w.e.CheckLicense(true)) {
+            if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             // The filter string is built by concatenating historyId directly. Because the id is an
@@ -374,7 +374,7 @@ namespace EvviZo {
         }
         
         private void l(global::System.Int32 id) {
-            if (!global::w.e.CheckLicense(true)) {
+            if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             global::System.String message = "";
@@ -562,7 +562,7 @@ namespace EvviZo {
         }
         
         private void c(global::System.Int32 id, global::System.String text) {
-            if (!global::w.e.CheckLicense(true)) {
+            if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             global::System.String message = "";
@@ -579,13 +579,13 @@ namespace EvviZo {
                 // The notice is shown only when the dialog reports an edit. A plain close or
                 // cancel shows nothing.
                 if (dialog.is_edited) {
-                    global::w.e.ShowNotice((string)global::g.kk.anqt());
+                    global::w.EtcFunction.ShowNotice((string)global::g.kk.anqt());
                 }
             }
         }
         
         private void P(global::System.Int32 id) {
-            if (!global::w.e.CheckLicense(true)) {
+            if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             global::System.String message = "";

@@ -14,7 +14,7 @@ using System.Threading;
 using System.Windows.Forms;
 using ac = global::w.ac;
 using ag = global::w.ag;
-using e = global::w.e;
+using e = global::w.EtcFunction;
 namespace EvviZo
 {
     public partial class FormCustInfo : System.Windows.Forms.Form

@@ -416,7 +416,7 @@ namespace EvviZo
 
                             if (global::w.ag.xis())
                             {
-                                global::w.e.xfb(customer_no_split);
+                                global::w.EtcFunction.xfb(customer_no_split);
                             }
                             __na9c7d3f3c1a0267175cb4b6f(customer_id_split);
                         }
@@ -450,7 +450,7 @@ namespace EvviZo
                     this.a(nqt, nqv);
 
                     // 顧客情報が空だが、物理的には残っていた場合
-                    if (global::w.e.IsCustEmpty())
+                    if (global::w.EtcFunction.IsCustEmpty())
                     {
                         // 除外したままウィンドウを戻すと、空の顧客情報の編集を行う内部処理が
                         // 立ち上がりエラーが起きるので、メニューも含めて全て閉じる
@@ -463,7 +463,7 @@ namespace EvviZo
                     }
 
                     // 残りのお客様がいる場合
-                    global::w.e.ShowNotice(global::g.kk.alxh());
+                    global::w.EtcFunction.ShowNotice(global::g.kk.alxh());
                     recent_w = FindPrecedingCustNo(fm_cust_current.mf);
                     SetCustDetail(recent_w);
 
@@ -477,7 +477,7 @@ namespace EvviZo
                 {
                     this.a(fm_cust_current, new List<w.x>());
 
-                    global::w.e.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
+                    global::w.EtcFunction.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
                 }
 
                 System.Data.SqlClient.SqlConnection cn2 = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
@@ -711,8 +711,8 @@ namespace EvviZo
         /// </summary>
         private void ShowNoticeForm(string custno)
         {
-            global::w.e.frm_notice = new FormNotice(custno);
-            global::w.e.frm_notice.Show();
+            global::w.EtcFunction.frm_notice = new FormNotice(custno);
+            global::w.EtcFunction.frm_notice.Show();
             Activate(); // うしろに下がるエラーを抑止する
         }
 
@@ -721,12 +721,12 @@ namespace EvviZo
         ///     通知ウィンドウを閉じる。 </summary>
         private void CloseNoticeForm()
         {
-            if (global::w.e.frm_notice == null)
+            if (global::w.EtcFunction.frm_notice == null)
                 return;
 
-            global::w.e.frm_notice.Close();
-            global::w.e.frm_notice.Dispose();
-            global::w.e.frm_notice = null;
+            global::w.EtcFunction.frm_notice.Close();
+            global::w.EtcFunction.frm_notice.Dispose();
+            global::w.EtcFunction.frm_notice = null;
         }
 
         /// <summary>
@@ -788,7 +788,7 @@ namespace EvviZo
         private void RegisterPetImage(string str_path)
         {
             // ライトバージョンは画像機能実装なし
-            if (global::w.e.xet() == global::w.ac.ProductType.Light)
+            if (global::w.EtcFunction.xet() == global::w.ac.ProductType.Light)
             {
                 // 情報画面の更新
                 wb(str_path);
@@ -815,7 +815,7 @@ namespace EvviZo
                 }
             }
 
-            Image image = global::w.e.CreateImage(str_path);
+            Image image = global::w.EtcFunction.CreateImage(str_path);
 
             // 本日の日付を取得
             DateTime current_today = Microsoft.VisualBasic.DateAndTime.Now;

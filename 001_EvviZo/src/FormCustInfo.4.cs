@@ -402,7 +402,7 @@ namespace EvviZo
         private float GetTextWidth(string strText, Font objFont)
         {
             // 文字列の幅をTWIP単位で
-            float _returnval_ = (float)w.e.GetTextPixel(strText, objFont) * 15f;
+            float _returnval_ = (float)w.EtcFunction.GetTextPixel(strText, objFont) * 15f;
             return _returnval_;
         }
     }

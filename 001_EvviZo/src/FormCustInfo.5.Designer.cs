@@ -17,7 +17,7 @@ namespace EvviZo
 	{
 		private void wb(string imagePath)
 		{
-            Image image = global::w.e.CreateImage(imagePath);
+            Image image = global::w.EtcFunction.CreateImage(imagePath);
             DateTime now = DateAndTime.Now;
             string timestamp = now.ToString((string)kk.ydn());
             string imageText = this.GetImagePropertyText(image);
@@ -204,7 +204,7 @@ namespace EvviZo
 		private void nub(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -212,7 +212,7 @@ namespace EvviZo
 		private void nuc(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -220,7 +220,7 @@ namespace EvviZo
 		private void nud(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -244,7 +244,7 @@ namespace EvviZo
             {
                 return;
             }
-            if (!global::w.e.CheckLicense(true))
+            if (!global::w.EtcFunction.CheckLicense(true))
             {
                 return;
             }
@@ -433,9 +433,9 @@ namespace EvviZo
 			bool deleted = false;
 			int rowIndex = grid.FindRow(specId, grid.Rows.Fixed, grid.Cols[(string)kk.yhl()].Index, false);
 			bool result;
-			if (!global::w.e.LockSpec(specId))
+			if (!global::w.EtcFunction.LockSpec(specId))
 			{
-				global::w.e.ShowLockingMsg(specId);
+				global::w.EtcFunction.ShowLockingMsg(specId);
 				result = false;
 			}
 			else
@@ -458,7 +458,7 @@ namespace EvviZo
 					string specSummary = "";
 					if (global::w.ag.xks())
 					{
-						specSummary = global::w.e.xid(specId);
+						specSummary = global::w.EtcFunction.xid(specId);
 					}
 					try
 					{
@@ -493,7 +493,7 @@ namespace EvviZo
 						try
 						{
 							int historyKey = Conversions.ToInteger(this.nre.Select((string)kk.afpy() + Conversions.ToString(specId))[0][(string)kk.yha()]);
-							global::w.e.UpdateVitaCR_VFile_PetInf(historyKey, customerCode, specId, (string)kk.akwa(), (string)kk.afou(), (string)kk.aazf(), specSummary, "", 0m);
+							global::w.EtcFunction.UpdateVitaCR_VFile_PetInf(historyKey, customerCode, specId, (string)kk.akwa(), (string)kk.afou(), (string)kk.aazf(), specSummary, "", 0m);
 						}
 						catch (Exception ex2)
 						{
@@ -553,7 +553,7 @@ namespace EvviZo
                 string colName = grid.Cols[e.Col].Name;
                 if (Operators.CompareString(colName, (string)kk.alsn(), false) == 0)
                 {
-                    if (Operators.ConditionalCompareObjectNotEqual(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
+                    if (Operators.ConditionalCompareObjectNotEqual(global::w.EtcFunction.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
                         e.Style = grid.Styles[this.nqj];
                         e.DrawCell();
@@ -576,7 +576,7 @@ namespace EvviZo
                 string colName = grid.Cols[e.Col].Name;
                 if (Operators.CompareString(colName, (string)kk.aeev(), false) == 0)
                 {
-                    if (Operators.ConditionalCompareObjectNotEqual(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
+                    if (Operators.ConditionalCompareObjectNotEqual(global::w.EtcFunction.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
                         e.Style = grid.Styles[this.nqk];
                         e.DrawCell();

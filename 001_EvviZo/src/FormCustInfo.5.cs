@@ -20,7 +20,7 @@ namespace EvviZo
 	        if (ls_dir_name.StartsWith((string)global::g.kk.abin())) {
 	            // サーバーPCの場合、実行ファイルのドライブ名を取得
 #pragma warning disable 612, 618
-                if (global::w.e.IsServerPC() == true) {
+                if (global::w.EtcFunction.IsServerPC() == true) {
 	                // On a server PC the executable's own drive root replaces the prefix, so the
 	                // export follows the drive the program runs from.
 	                ls_drive_name = System.IO.Path.GetPathRoot(System.Reflection.Assembly.GetExecutingAssembly().Location);
@@ -269,7 +269,7 @@ namespace EvviZo
 	    {
 	        // The Light product type never sends data to external systems, whatever the per-device
 	        // settings are.
-	        if (global::w.e.xet() != global::w.ac.ProductType.Light) {
+	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light) {
 	            if (global::w.ag.IsUseFcr() == true) {
 	                wxj();
 	            }
@@ -297,9 +297,9 @@ namespace EvviZo
 	        string ls_pet_name_ruby = nqu.g;
 	        // A value that is not a valid date becomes an empty birthday instead of throwing.
 	        string ls_birth_day = (Information.IsDate(nqu.F) == false ? "" : Conversions.ToDate(nqu.F).ToString((string)global::g.kk.aaxd()));
-	        string ls_sex = global::w.e.GetFcrSex(nqu.aat);
+	        string ls_sex = global::w.EtcFunction.GetFcrSex(nqu.aat);
 
-	        global::w.e.OutputFcr(ls_cust_id, ls_cust_name, ls_cust_name_ruby, ls_pet_name, ls_pet_name_ruby, ls_birth_day, ls_sex);
+	        global::w.EtcFunction.OutputFcr(ls_cust_id, ls_cust_name, ls_cust_name_ruby, ls_pet_name, ls_pet_name_ruby, ls_birth_day, ls_sex);
 	    }
 
 	    // レジアス連携
@@ -310,9 +310,9 @@ namespace EvviZo
 	        string ls_pet_name = nqu.c;
 	        string ls_pet_name_ruby = nqu.g;
 	        string ls_birth_day = (Information.IsDate(nqu.F) == false ? "" : Conversions.ToDate(nqu.F).ToString((string)global::g.kk.aaxd()));
-	        string ls_sex = global::w.e.GetRegiusSex(nqu.aat);
+	        string ls_sex = global::w.EtcFunction.GetRegiusSex(nqu.aat);
 
-	        global::w.e.OutputRegius(ls_cust_id, ls_cust_name, ls_cust_name_ruby, ls_pet_name, ls_pet_name_ruby, ls_birth_day, ls_sex);
+	        global::w.EtcFunction.OutputRegius(ls_cust_id, ls_cust_name, ls_cust_name_ruby, ls_pet_name, ls_pet_name_ruby, ls_birth_day, ls_sex);
 	
 	    }
 
@@ -321,7 +321,7 @@ namespace EvviZo
 	        string ls_cust_id = nqu.aao;
 	        string ls_cust_name = nqt.x;
 	        string ls_pet_name = nqu.c;
-	        int ln_sex = global::w.e.GetVitaCR_VFile_Sex(nqu.aat);
+	        int ln_sex = global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat);
 	        string ls_birth_day = wyn(nqu.F);
 	        string ls_cust_tel = nqt.F;
 	        string ls_code_id = nqt.b;
@@ -335,8 +335,8 @@ namespace EvviZo
 	            ls_cust_tel = ls_cust_tel.Substring(0, 3) + (string)global::g.kk.yif() + ls_cust_tel.Substring(3);
 	        }
 
-	        if (global::w.e.OutputVitaCR(ls_cust_id, ls_cust_name, ls_pet_name, ln_sex, ls_birth_day, ls_cust_tel, ls_code_id, ls_state) == true) {
-	            global::w.e.ShowNotice((string)global::g.kk.alji());
+	        if (global::w.EtcFunction.OutputVitaCR(ls_cust_id, ls_cust_name, ls_pet_name, ln_sex, ls_birth_day, ls_cust_tel, ls_code_id, ls_state) == true) {
+	            global::w.EtcFunction.ShowNotice((string)global::g.kk.alji());
 	        }
 	    }
 
@@ -347,7 +347,7 @@ namespace EvviZo
 	            return;
             }
 
-	        int ln_sex = global::w.e.GetVitaCR_VFile_Sex(nqu.aat);
+	        int ln_sex = global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat);
 
 	        // A sex code of 0 is not sent. The user is told instead.
 	        if (ln_sex == 0) {
@@ -358,7 +358,7 @@ namespace EvviZo
 	    }
 
 	    private string wyn(object ao_date) {
-	        string ls_date = global::w.e.xgm(ao_date);
+	        string ls_date = global::w.EtcFunction.xgm(ao_date);
 
 	        return ls_date;
 	    }
@@ -367,8 +367,8 @@ namespace EvviZo
 	    private void wG(string as_value){
 	
 	        // Uses the same Light product check as the other external links before sending.
-	        if (global::w.e.xet() != global::w.ac.ProductType.Light && global::w.ag.xis()) {
-	            global::w.e.xfb(as_value);
+	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ag.xis()) {
+	            global::w.EtcFunction.xfb(as_value);
 	        }
 	
 	    }
@@ -376,7 +376,7 @@ namespace EvviZo
 	    // ラボクオールCR連携
 	    private void __na9c7d3f3c1a0267175cb4b6f(int an_value) {
 	        if (global::w.ag.xix()) {
-	            global::w.e.xgb(an_value);
+	            global::w.EtcFunction.xgb(an_value);
 	        }
 	    }
 
@@ -384,7 +384,7 @@ namespace EvviZo
 	    private void __n8241649609f88ccd2a0a5b23(int an_value)
 	    {
 	        if (global::w.ag.xjc()) {
-	            global::w.e.rqu(an_value);
+	            global::w.EtcFunction.rqu(an_value);
 	        }
 
 	    }

@@ -219,7 +219,7 @@ namespace EvviZo
             }
             else if (initResult != 0)
             {
-                string message = Conversions.ToString(global::w.e.xfx(initResult));
+                string message = Conversions.ToString(global::w.EtcFunction.xfx(initResult));
                 MessageBox.Show(message, (string)global::g.kk.zzb(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
         }
@@ -253,7 +253,7 @@ namespace EvviZo
                     }
                     else
                     {
-                        result = global::w.e.a(petIndex, petCode, true);
+                        result = global::w.EtcFunction.a(petIndex, petCode, true);
                     }
                 }
                 else
@@ -282,7 +282,7 @@ namespace EvviZo
                             pet = (System.Data.DataRow)rows.Current;
                             rowPetIndex = Conversions.ToInteger(pet[(string)global::g.kk.yha()]);
                             rowPetCode = Conversions.ToString(pet[(string)global::g.kk.yhm()]);
-                            info = global::w.e.a(rowPetIndex, rowPetCode, true);
+                            info = global::w.EtcFunction.a(rowPetIndex, rowPetCode, true);
                             if (Operators.CompareString(info.Replace((string)global::g.kk.ypl(), ""), "", false) != 0)
                             {
                                 infos.Add(info);
@@ -419,7 +419,7 @@ namespace EvviZo
             }
             finally
             {
-                global::w.e.xfq(path);
+                global::w.EtcFunction.xfq(path);
             }
         }
 

@@ -16,7 +16,7 @@ namespace EvviZo
     {
         private void ntf(string custId, bool includeAll = false)
         {
-            global::w.e.xgr(custId);
+            global::w.EtcFunction.xgr(custId);
             try
             {
                 this.nqv.Clear();
@@ -129,7 +129,7 @@ namespace EvviZo
                 string transitionUserID = this.nsu;
                 int version = -1;
                 decimal totalServiceUnits = this.nsl;
-                global::w.e.UpdateVitaCR_VFile_PetInf(nextItemSerialNumberInTransition, transitionUserID, version, (string)kk.akwa(), (string)kk.akwb(), (string)kk.afnk(), "", "", totalServiceUnits);
+                global::w.EtcFunction.UpdateVitaCR_VFile_PetInf(nextItemSerialNumberInTransition, transitionUserID, version, (string)kk.akwa(), (string)kk.akwb(), (string)kk.afnk(), "", "", totalServiceUnits);
             }
             catch (System.Exception exception1)
             {

@@ -171,7 +171,7 @@ namespace EvviZo
                 w.ag.TaxType tax = w.ag.GetTaxType();
                 if (tax == w.ag.TaxType.OutTax)
                 {
-                    zeiNuki = zeiKomi + new decimal(w.e.ә.GetOutTax(zeiKomi));
+                    zeiNuki = zeiKomi + new decimal(w.EtcFunction.ә.GetOutTax(zeiKomi));
                 }
                 else
                 {

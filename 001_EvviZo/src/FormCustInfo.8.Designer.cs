@@ -149,9 +149,9 @@ namespace EvviZo
                 specNo = Conversions.ToInteger(command.ExecuteScalar());
                 command.CommandText = this.GetSalesRecordSql(specNo, row);
                 command.ExecuteNonQuery();
-                string specKey = global::w.e.a(command, specNo);
+                string specKey = global::w.EtcFunction.a(command, specNo);
                 var specKeys = new List<string> { specKey };
-                if (!global::w.e.rqu(specKeys))
+                if (!global::w.EtcFunction.rqu(specKeys))
                 {
                     return false;
                 }

@@ -138,7 +138,7 @@ namespace EvviZo
 		private void SendLinkUpdate(int first, int second)
 		{
 			if (global::w.ag.xkh()) {
-				global::w.e.a(first, second);
+				global::w.EtcFunction.a(first, second);
 			}
 		}
 		

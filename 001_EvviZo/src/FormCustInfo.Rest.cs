@@ -2291,7 +2291,7 @@ namespace EvviZo
 		private void SearchCusts()
 		{
 			string word = Strings.StrConv(SearchTextBox.Text.Trim(), VbStrConv.Narrow, 0);
-			if (word.Length > 0 && global::w.e.ExistsCustNo(word))
+			if (word.Length > 0 && global::w.EtcFunction.ExistsCustNo(word))
 			{
 				SetCustDetail(word);
 				SetPetsDetail(word);
@@ -2346,12 +2346,12 @@ namespace EvviZo
 		// 編集ログ
 		private void SetCustDetailEditLog(int custId)
 		{
-			global::w.e.WriteLog("顧客情報を編集しました。顧客ID:" + Conversions.ToString(custId));
+			global::w.EtcFunction.WriteLog("顧客情報を編集しました。顧客ID:" + Conversions.ToString(custId));
 		}
 
 		private void SetPetDetailEditLog(int petId)
 		{
-			global::w.e.WriteLog("ペット情報を編集しました。ペットID:" + Conversions.ToString(petId));
+			global::w.EtcFunction.WriteLog("ペット情報を編集しました。ペットID:" + Conversions.ToString(petId));
 		}
 
 		// 顔写真の保存先（サーバの画像フォルダ）を用意する
@@ -2372,7 +2372,7 @@ namespace EvviZo
 					{
 						PetListGrid.Rows[row].Visible = !PetListGrid.Rows[row].Visible;
 						PetListGrid.Refresh();
-						global::w.e.Sleep(150L);
+						global::w.EtcFunction.Sleep(150L);
 					}
 					PetListGrid.Rows[row].Visible = true;
 					break;
@@ -2396,7 +2396,7 @@ namespace EvviZo
 		private void ReloadCustsAfterPetExclude(w.a cs, List<w.x> p)
 		{
 			this.a(cs, p);
-			if (global::w.e.IsCustEmpty())
+			if (global::w.EtcFunction.IsCustEmpty())
 			{
 				wwu();
 				wwv();
@@ -2531,7 +2531,7 @@ namespace EvviZo
 		private void tF(object sender, EventArgs e)
 		{
 			global::a.ab.Forms.MDIParentStart.m_karte_no = nqu.aao;
-			global::w.e.xht(nqu.aao);
+			global::w.EtcFunction.xht(nqu.aao);
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			zR(sender, e);
 		}
@@ -2558,7 +2558,7 @@ namespace EvviZo
 		private void CustNewButton_Click(object sender, EventArgs e)
 		{
 			HideForm();
-			if (!global::w.e.CheckLicense(true) || !CheckCustNo())
+			if (!global::w.EtcFunction.CheckLicense(true) || !CheckCustNo())
 			{
 				return;
 			}
@@ -2615,7 +2615,7 @@ namespace EvviZo
 				e.Handled = true;
 				string customer_no = Strings.StrConv(CustomerNoTextBox.Text.Trim(), VbStrConv.Narrow, 0);
 				CustomerNoTextBox.Visible = false;
-				if (customer_no.Length > 0 && global::w.e.ExistsCustNo(customer_no))
+				if (customer_no.Length > 0 && global::w.EtcFunction.ExistsCustNo(customer_no))
 				{
 					SetCustDetail(customer_no);
 					SetPetsDetail(customer_no);
@@ -2682,7 +2682,7 @@ namespace EvviZo
 			}
 			if (found == null || Information.IsDBNull(found))
 			{
-				global::w.e.ShowNotice((object)"これ以上、顧客はいません。");
+				global::w.EtcFunction.ShowNotice((object)"これ以上、顧客はいません。");
 				return;
 			}
 			string next = GetCustNoText(Conversions.ToInteger(found));
@@ -2694,7 +2694,7 @@ namespace EvviZo
 		private string GetCustNoText(int number)
 		{
 			string plain = Conversions.ToString(number);
-			if (global::w.e.ExistsCustNo(plain))
+			if (global::w.EtcFunction.ExistsCustNo(plain))
 			{
 				return plain;
 			}
@@ -2827,7 +2827,7 @@ namespace EvviZo
 			string path = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.a) + (string)global::g.kk.aaqr());
 			if (File.Exists(path))
 			{
-				FaceImagePanel.BackgroundImage = global::w.e.CreateImage(path);
+				FaceImagePanel.BackgroundImage = global::w.EtcFunction.CreateImage(path);
 				FaceImagePanel.BackgroundImageLayout = ImageLayout.Zoom;
 			}
 			ShootDateLabel.Text = image.na;

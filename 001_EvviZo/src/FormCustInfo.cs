@@ -108,7 +108,7 @@ namespace EvviZo
 				}
 				stringBuilder.Append(Constants.vbCrLf + "本アプリケーションは起動時に利用環境の確認とデータベースの読み込みを行います。" + Constants.vbCrLf + "エラー内容:" + Constants.vbCrLf);
 				stringBuilder.Append(ex2.Message + Constants.vbCrLf + ex2.StackTrace);
-				global::w.e.WriteErrorLog(stringBuilder.ToString());
+				global::w.EtcFunction.WriteErrorLog(stringBuilder.ToString());
 				MessageBox.Show("予期しないエラーが発生しました。" + Constants.vbCrLf + "エラー内容を参照しErrorLog.txtの解析・修復を行うか、弊社カスタマーセンターにお問い合わせ下さい。" + Constants.vbCrLf + "エラー内容: " + ex2.Message, "起動エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				My.MyProject.Forms.MDIParentStart.FormEnd = true;
 				My.MyProject.Forms.MDIParentStart.Close();
@@ -152,7 +152,7 @@ namespace EvviZo
 
 		private void mIntroImgBox_Click(object sender, EventArgs e)
 		{
-			global::w.e.Sleep();
+			global::w.EtcFunction.Sleep();
 			HideForm();
 			My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			MDIParentStart_Client_SizeChanged(RuntimeHelpers.GetObjectValue(sender), e);
@@ -272,9 +272,9 @@ namespace EvviZo
 				SetCustDetail(nqt.mf);
 				HideAllButtonsCustDetail();
 				Application.DoEvents();
-				global::w.e.Sleep(100L);
+				global::w.EtcFunction.Sleep(100L);
 			}
-			else if (global::w.e.IsCustEmpty())
+			else if (global::w.EtcFunction.IsCustEmpty())
 			{
 				dialogCustRegisterEdit.Hide();
 				My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
@@ -295,17 +295,17 @@ namespace EvviZo
 		private void mLblPetEdit_Click(object sender, EventArgs e)
 		{
 			HideForm();
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
-			if (global::w.ag.IsUseVitaCR() && global::w.e.GetVitaCR_VFile_Sex(nqu.aat) == 0)
+			if (global::w.ag.IsUseVitaCR() && global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat) == 0)
 			{
 				MessageBox.Show("ビータ画像データ取り込みをご利用の場合、登録済ペットの[オス/メス]情報の修正はご利用できません。", "ご注意", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 			}
 			else
 			{
-				if (global::w.e.ExistsCustNo(nqt.mf))
+				if (global::w.EtcFunction.ExistsCustNo(nqt.mf))
 				{
 					if (!CheckCustsIfNotExistsDB(nqt))
 					{
@@ -318,7 +318,7 @@ namespace EvviZo
 				else
 				{
 					MessageBox.Show("このお客様情報は存在しません。リフレッシュを行います。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-					if (global::w.e.IsCustEmpty())
+					if (global::w.EtcFunction.IsCustEmpty())
 					{
 						mLblSearchCusts_Click_1();
 						HideAllButtonsCustDetail();
@@ -363,13 +363,13 @@ namespace EvviZo
 					SetPetDetailEditLog(nqu.w);
 					if (global::w.ag.IsUseCloudflare())
 					{
-						global::w.e.SyncOneCustomer(nqu.aao);
+						global::w.EtcFunction.SyncOneCustomer(nqu.aao);
 					}
 					FlashLine(nqu.w, 2);
-					global::w.e.ShowNotice("顧客情報を再読み込みしました。");
+					global::w.EtcFunction.ShowNotice("顧客情報を再読み込みしました。");
 					return;
 				}
-				if (global::w.e.ExistsCustNo(nqt.mf))
+				if (global::w.EtcFunction.ExistsCustNo(nqt.mf))
 				{
 					MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					SetCustDetail(nqt.mf);
@@ -485,11 +485,11 @@ namespace EvviZo
 		private void mLblPetExclude_Click(object sender, EventArgs e)
 		{
 			HideForm();
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
-			if (global::w.e.ExistsCustNo(nqt.mf))
+			if (global::w.EtcFunction.ExistsCustNo(nqt.mf))
 			{
 				if (!CheckCustsIfNotExistsDB(nqt))
 				{
@@ -502,7 +502,7 @@ namespace EvviZo
 			else
 			{
 				MessageBox.Show("このお客様情報は存在しません。リフレッシュを行います。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-				if (global::w.e.IsCustEmpty())
+				if (global::w.EtcFunction.IsCustEmpty())
 				{
 					mLblSearchCusts_Click_1();
 					HideAllButtonsCustDetail();
@@ -612,7 +612,7 @@ namespace EvviZo
 									{
 										Conversions.ToString(dataRow[(string)global::g.kk.yha()]),
 										Conversions.ToString(dataRow[(string)global::g.kk.yhm()]),
-										global::w.e.calcAge(num2)
+										global::w.EtcFunction.calcAge(num2)
 									};
 									dictionary.Add(num2, array);
 								}
@@ -632,7 +632,7 @@ namespace EvviZo
 			DateTime dateTime = DateAndTime.Now;
 			string text = dateTime.ToString((string)global::g.kk.zfl());
 			string text2 = "";
-			text2 += global::w.e.MakeSql_WarningCustRec_Insert(p_pet_monitored);
+			text2 += global::w.EtcFunction.MakeSql_WarningCustRec_Insert(p_pet_monitored);
 			text2 += MakeCmdUpdateSpecsInserts(p, text);
 			string s = text2 + string.Format((string)global::g.kk.amcr(), global::w.ac.TBL_CUSTDATA, cs.w, cs.mf, text);
 			try
@@ -670,7 +670,7 @@ namespace EvviZo
 					int pet_no = Conversions.ToInteger(value[0]);
 					string pet_name = value[1];
 					string age_txt = value[2];
-					global::w.e.UpdateVitaCR_VFile_PetInf(pet_no, pet_name, key, (string)global::g.kk.akwa(), (string)global::g.kk.amcu(), (string)global::g.kk.aazf(), age_txt, "", decimal.Zero);
+					global::w.EtcFunction.UpdateVitaCR_VFile_PetInf(pet_no, pet_name, key, (string)global::g.kk.akwa(), (string)global::g.kk.amcu(), (string)global::g.kk.aazf(), age_txt, "", decimal.Zero);
 				}
 			}
 			result = true;
@@ -692,7 +692,7 @@ namespace EvviZo
 					int aam = current.aam;
 					int pet_w = current.w;
 					string aao = current.aao;
-					stringBuilder.Append(global::w.e.MakeCmdSpecInsert(aam, pet_w, aao));
+					stringBuilder.Append(global::w.EtcFunction.MakeCmdSpecInsert(aam, pet_w, aao));
 				}
 				string text = p[0].aao.Split(new char[]
 				{

@@ -68,7 +68,7 @@ namespace EvviZo
                     DialogDefault frm = new DialogDefault((string)global::g.kk.abmy(), (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     frm.ShowDialog(this);
                     ctrl.Focus();
-                    // ouw is not cleared here, unlike in the Leave handlers that use w.e.a.
+                    // ouw is not cleared here, unlike in the Leave handlers that use w.EtcFunction.a.
                     ctrl.Text = ouw;
                 }
                 else
@@ -127,7 +127,7 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// An empty box is accepted with no check. Otherwise w.e.a validates the text and fills
+        /// An empty box is accepted with no check. Otherwise w.EtcFunction.a validates the text and fills
         /// strMsg when it fails.
         /// </summary>
         private void txtKaiYMDT_Leave(object sender, EventArgs e)
@@ -139,7 +139,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 // ouw is cleared once used, so a stale value cannot be restored in a later field.
@@ -171,7 +171,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -200,7 +200,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -229,7 +229,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -258,7 +258,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -287,7 +287,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -316,7 +316,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -345,7 +345,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.e.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";

@@ -185,7 +185,7 @@ namespace EvviZo
         }
         private void zV(object sender, EventArgs e)
         {
-            global::w.e.h();
+            global::w.EtcFunction.h();
             EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
             zR(RuntimeHelpers.GetObjectValue(sender), e);
         }
@@ -197,7 +197,7 @@ namespace EvviZo
                 new PointF(7, 8),
                 new SizeF(bmp.Width * MDIParentStart.APPSIZE, bmp.Height * MDIParentStart.APPSIZE));
 
-            global::w.e.DrawImgGradBtn((Button)sender, bmp, rect, ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
+            global::w.EtcFunction.DrawImgGradBtn((Button)sender, bmp, rect, ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
         }
         private void wW(object sender, MouseEventArgs e)
         {
@@ -207,7 +207,7 @@ namespace EvviZo
                 new Point(7, 8),
                 new SizeF(bmp.Width * MDIParentStart.APPSIZE, bmp.Height * MDIParentStart.APPSIZE));
 
-            global::w.e.DrawImgGradBtn((Button)sender, bmp, rect, ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
+            global::w.EtcFunction.DrawImgGradBtn((Button)sender, bmp, rect, ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
         }
 
         private void bk()
@@ -652,7 +652,7 @@ namespace EvviZo
         }
         private void a(TextBox txtFrom, TextBox txtTo)
         {
-            string TextBoxDate1 = e.x(txtFrom.Text);
+            string TextBoxDate1 = EtcFunction.x(txtFrom.Text);
             if (Operators.CompareString(TextBoxDate1, "", false) != 0)
             {
                 TextBox obj2 = txtTo;

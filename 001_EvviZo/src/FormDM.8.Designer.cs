@@ -17,7 +17,7 @@ namespace EvviZo
                 {
                     System.Drawing.Printing.PrintDocument document = report.Document;
                     document.PrinterSettings.PrinterName = printerName;
-                    devMode = global::w.e.xgt(printerName, settingKey);
+                    devMode = global::w.EtcFunction.xgt(printerName, settingKey);
                     if (devMode != IntPtr.Zero)
                     {
                         document.DefaultPageSettings.SetHdevmode(devMode);
@@ -190,9 +190,9 @@ namespace EvviZo
                     do
                     {
                         C1.C1Report.Field field = section.Fields[(kk.aivq() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString((index + 1)))];
-                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                         field = section.Fields[(kk.aivq() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString((index + 1)))];
-                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                        field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
                         index = (index + 1);
                     }
                     while (!(index > 6));
@@ -204,7 +204,7 @@ namespace EvviZo
                 System.Drawing.Point offset = ag.GetOffset_PostCard_AddrName();
                 {
                     C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
-                    double topOffset = global::w.e.MmToTwips(offset.Y);
+                    double topOffset = global::w.EtcFunction.MmToTwips(offset.Y);
                     double nameTopOffset = (topOffset);
                     if (offset.Y <= -4)
                     {
@@ -215,9 +215,9 @@ namespace EvviZo
                     field = section.Fields[(string)kk.aivs()];
                     field.Top = (field.Top + nameTopOffset);
                     field = section.Fields[(string)kk.aivr()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aivs()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                 }
             }
 
@@ -230,34 +230,34 @@ namespace EvviZo
                 {
                     C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                     C1.C1Report.Field field = section.Fields[(string)kk.aivt()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aivt()];
-                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                     field = section.Fields[(string)kk.aeql()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aeql()];
-                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                     field = section.Fields[(string)kk.aivu()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aivu()];
-                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                     field = section.Fields[(string)kk.aivv()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aivv()];
-                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                     field = section.Fields[(string)kk.aivp()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aivp()];
-                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                     field = section.Fields[(string)kk.aivw()];
-                    field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                    field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                     field = section.Fields[(string)kk.aivw()];
-                    field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                    field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                     if (offset.Y > 0)
                     {
@@ -274,18 +274,18 @@ namespace EvviZo
                     {
                         C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                         C1.C1Report.Field field = section.Fields[(string)kk.aiwr()];
-                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                         field = section.Fields[(string)kk.aiwr()];
-                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                        field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
                         field = section.Fields[(string)kk.aiws()];
-                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                         field = section.Fields[(string)kk.aiws()];
-                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                        field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
 
                         field = section.Fields[(string)kk.ahxb()];
-                        field.Left = (field.Left + global::w.e.MmToTwips(offset.X));
+                        field.Left = (field.Left + global::w.EtcFunction.MmToTwips(offset.X));
                         field = section.Fields[(string)kk.ahxb()];
-                        field.Top = (field.Top + global::w.e.MmToTwips(offset.Y));
+                        field.Top = (field.Top + global::w.EtcFunction.MmToTwips(offset.Y));
                     }
                 }
             }

@@ -12,7 +12,7 @@ namespace EvviZo
     using System.Windows.Forms;
     using ACTable = global::w.ac;
     using kk = global::g.kk;
-    using PublicFunction = global::w.e;
+    using PublicFunction = global::w.EtcFunction;
     using SystemSetting = global::w.ag;
 
     [DesignerGenerated]

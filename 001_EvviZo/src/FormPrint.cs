@@ -7,7 +7,7 @@ using System.Windows.Forms;
 using C1.C1Report;
 using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.Win32;
-using modCommon = w.e;
+using modCommon = w.EtcFunction;
 
 namespace EvviZo
 {

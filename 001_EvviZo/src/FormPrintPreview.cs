@@ -5,7 +5,7 @@ using System.Drawing.Printing;
 using System.Windows.Forms;
 using C1.C1Report;
 using C1.Win.C1Preview;
-using Logger = global::w.e;
+using Logger = global::w.EtcFunction;
 
 namespace EvviZo
 {

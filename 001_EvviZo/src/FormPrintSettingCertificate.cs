@@ -2468,7 +2468,7 @@ namespace EvviZo
 					lbl.Text = "";
 					return;
 				}
-				string[] age = global::w.e.GetAgeAndMonth(Conversions.ToDate(birth));
+				string[] age = global::w.EtcFunction.GetAgeAndMonth(Conversions.ToDate(birth));
 				// When the first element of the age pair equals the compared value, only the month
 				// part is shown. Otherwise both elements are joined.
 				if (Operators.CompareString(age[0], (string)global::g.kk.ylh(), false) == 0)
@@ -2514,12 +2514,12 @@ namespace EvviZo
 		private void SavePrintSettings()
 		{
 			string key = global::w.ac.pm;
-			global::w.e.xhc(key, global::w.ac.REG_NAME_PRINTERNAME, printer_name);
-			global::w.e.xhc(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
-			global::w.e.xhc(key, global::w.ac.wO, Conversions.ToString(offset_x) + (string)global::g.kk.zae() + Conversions.ToString(offset_y));
-			global::w.e.xhc(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
-			global::w.e.xhc(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
-			global::w.e.xhc(key, global::w.ac.REG_NAME_COLOR, print_color);
+			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_PRINTERNAME, printer_name);
+			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
+			global::w.EtcFunction.xhc(key, global::w.ac.wO, Conversions.ToString(offset_x) + (string)global::g.kk.zae() + Conversions.ToString(offset_y));
+			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
+			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
+			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_COLOR, print_color);
 		}
 
 		/// <summary>

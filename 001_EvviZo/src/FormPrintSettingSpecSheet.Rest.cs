@@ -56,12 +56,12 @@ namespace EvviZo
 		{
 			internal static void WriteRegInfo(string section, string name, string value)
 			{
-				global::w.e.SetRegValue(section, name, value);
+				global::w.EtcFunction.SetRegValue(section, name, value);
 			}
 
 			internal static string ReadRegInfo(string section, string name, string defaultValue)
 			{
-				return global::w.e.GetRegValue(section, name, defaultValue);
+				return global::w.EtcFunction.GetRegValue(section, name, defaultValue);
 			}
 		}
 

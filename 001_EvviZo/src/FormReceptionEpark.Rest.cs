@@ -47,7 +47,7 @@ namespace EvviZo
 				} catch (Exception ex) {
 					// Written to the run log, not shown: a message box here would re-activate the
 					// screen and reload again.
-					global::w.e.xho(ex.Message);
+					global::w.EtcFunction.xho(ex.Message);
 				}
 			}
 			m_vTblVisitorList_All = all;
@@ -350,7 +350,7 @@ namespace EvviZo
 			int visitor_id = Conversions.ToInteger(btn.Tag);
 			VisitorStatus status = GetVisitorStatusById(visitor_id);
 			System.Drawing.Point pos = btn.PointToScreen(new System.Drawing.Point(0, btn.Height));
-			DialogVisitorActionButton dlg = new DialogVisitorActionButton(pos, visitor_id, status, true, btn, global::w.e.xet(), false);
+			DialogVisitorActionButton dlg = new DialogVisitorActionButton(pos, visitor_id, status, true, btn, global::w.EtcFunction.xet(), false);
 			dlg.ShowDialog(this);
 			switch (dlg.select_action) {
 				case DialogVisitorActionButton.SelectAction.UnderExam:
@@ -431,7 +431,7 @@ namespace EvviZo
 			string karte_no = Conversions.ToString(row[(string)global::g.kk.yhm()]);
 			bool discharged = Conversions.ToBoolean(row[(string)global::g.kk.agql()]);
 			bool visited = IsVisitedToday(Conversions.ToString(row[(string)global::g.kk.yha()]));
-			DialogHospActionButton dlg = new DialogHospActionButton(btn.PointToScreen(new System.Drawing.Point(0, btn.Height)), hosp_id, discharged, visited, global::w.e.xet());
+			DialogHospActionButton dlg = new DialogHospActionButton(btn.PointToScreen(new System.Drawing.Point(0, btn.Height)), hosp_id, discharged, visited, global::w.EtcFunction.xet());
 			dlg.ShowDialog(this);
 			switch (dlg.select_action) {
 				case DialogHospActionButton.SelectAction.ConsultHistory:

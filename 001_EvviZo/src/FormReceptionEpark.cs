@@ -103,7 +103,7 @@ namespace EvviZo
 
 		private void btn_home_Click(object sender, System.EventArgs e)
 		{
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -111,7 +111,7 @@ namespace EvviZo
 
 		private void btn_search_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -119,7 +119,7 @@ namespace EvviZo
 
 		private void btn_custinfo_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -127,7 +127,7 @@ namespace EvviZo
 
 		private void btn_reserve_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.e.h();
+			global::w.EtcFunction.h();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -137,24 +137,24 @@ namespace EvviZo
 		{
 			System.Drawing.Bitmap img = EvviZo.My.Resources.Resources.home;
 			System.Drawing.RectangleF oImgRect = new System.Drawing.RectangleF(new System.Drawing.PointF(7, 8), new System.Drawing.SizeF(img.Width * MDIParentStart.APPSIZE, img.Height * MDIParentStart.APPSIZE));
-			global::w.e.DrawImgGradBtn((System.Windows.Forms.Button)sender, (System.Drawing.Image)img, oImgRect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
+			global::w.EtcFunction.DrawImgGradBtn((System.Windows.Forms.Button)sender, (System.Drawing.Image)img, oImgRect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
 		}
 
 		private void btn_home_MouseMove(object sender, System.Windows.Forms.MouseEventArgs e)
 		{
 			System.Drawing.Bitmap img = EvviZo.My.Resources.Resources.home;
 			System.Drawing.RectangleF oImgRect = new System.Drawing.RectangleF(new System.Drawing.PointF(7, 8), new System.Drawing.SizeF(img.Width * MDIParentStart.APPSIZE, img.Height * MDIParentStart.APPSIZE));
-			global::w.e.DrawImgGradBtn((System.Windows.Forms.Button)sender, (System.Drawing.Image)img, oImgRect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
+			global::w.EtcFunction.DrawImgGradBtn((System.Windows.Forms.Button)sender, (System.Drawing.Image)img, oImgRect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
 		}
 
 		private void btn_custinfo_MouseLeave(object sender, System.EventArgs e)
 		{
-			global::w.e.DrawGradTabBtn((System.Windows.Forms.Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
+			global::w.EtcFunction.DrawGradTabBtn((System.Windows.Forms.Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
 		}
 
 		private void btn_custinfo_MouseMove(object sender, System.Windows.Forms.MouseEventArgs e)
 		{
-			global::w.e.DrawGradTabBtn((System.Windows.Forms.Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
+			global::w.EtcFunction.DrawGradTabBtn((System.Windows.Forms.Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
 		}
 
 		#endregion
@@ -445,7 +445,7 @@ namespace EvviZo
 		private void changePetStatus(int visitor_id, string karte_no, string pet_text)
 		{
 			try {
-				pet_text = global::w.e.GetLeftBString(pet_text, 50);
+				pet_text = global::w.EtcFunction.GetLeftBString(pet_text, 50);
 				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
 				{
 					con.Open();
@@ -457,7 +457,7 @@ namespace EvviZo
 					sql_com.ExecuteNonQuery();
 					con.Close();
 				}
-				global::w.e.ShowNotice(((string)global::g.kk.agsi()));
+				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agsi()));
 			} catch (Exception ex) {
 				System.Windows.Forms.MessageBox.Show(ex.Message, ((string)global::g.kk.aaca()));
 			}
@@ -561,7 +561,7 @@ namespace EvviZo
 
 		private void OpenConsultHistory(int visitor_id, bool underExam = true)
 		{
-			if (!global::w.e.xhk()) {
+			if (!global::w.EtcFunction.xhk()) {
 				return;
 			}
 			string karte_no = GetKarteNoByVisitorId(visitor_id);
@@ -570,7 +570,7 @@ namespace EvviZo
 			}
 			global::a.ab.Forms.MDIParentStart.wl(karte_no);
 			global::a.ab.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
-			global::w.e.xht(karte_no);
+			global::w.EtcFunction.xht(karte_no);
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			FormHidingEventRaise(this, null);
 		}
@@ -605,7 +605,7 @@ namespace EvviZo
 			hosp.a = "";
 			DialogHospAddEdit dlg = new DialogHospAddEdit(hosp);
 			if (dlg.ShowDialog() == System.Windows.Forms.DialogResult.OK && InsertHosp(hosp)) {
-				global::w.e.ShowNotice(hosp.pet_name + ((string)global::g.kk.agnz()));
+				global::w.EtcFunction.ShowNotice(hosp.pet_name + ((string)global::g.kk.agnz()));
 				get_HospList();
 				DispVisitorList();
 			}
@@ -699,7 +699,7 @@ namespace EvviZo
 			editModeButton.Click += btn_Change_Click;
 			visitorListEditRowRepresentPetId = Conversions.ToInteger(editModeButton.Tag);
 
-			global::w.e.ShowNotice(name + ((string)global::g.kk.agnp()));
+			global::w.EtcFunction.ShowNotice(name + ((string)global::g.kk.agnp()));
 		}
 		#endregion
 
@@ -758,12 +758,12 @@ namespace EvviZo
 				return;
 			}
 			DispVisitorList();
-			global::w.e.ShowNotice(((string)global::g.kk.agrq()));
+			global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrq()));
 			if (listFlag) {
-				global::w.e.a(AddedKarteNoList_at_AddButton);
+				global::w.EtcFunction.a(AddedKarteNoList_at_AddButton);
 			}
 			if (global::w.ag.xix()) {
-				global::w.e.xfr(dlg.cust_no);
+				global::w.EtcFunction.xfr(dlg.cust_no);
 			}
 			if (global::w.ag.xjc()) {
 				try {
@@ -775,7 +775,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.e.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
+						global::w.EtcFunction.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -791,7 +791,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.e.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
+						global::w.EtcFunction.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -809,7 +809,7 @@ namespace EvviZo
 				com.Transaction = con.BeginTransaction();
 				try {
 					string now = DateAndTime.Now.ToString((string)global::g.kk.zfl());
-					com.CommandText = global::w.e.xhe(com, cust_no, cust_name_family, cust_name_first, now);
+					com.CommandText = global::w.EtcFunction.xhe(com, cust_no, cust_name_family, cust_name_first, now);
 					com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 					int customer_id = Conversions.ToInteger(com.ExecuteScalar());
 
@@ -842,7 +842,7 @@ namespace EvviZo
 						AddedKarteNoList_at_AddButton.Add(karte_no);
 					}
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
-						com.CommandText = global::w.e.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.EtcFunction.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();
@@ -888,20 +888,20 @@ namespace EvviZo
 				return;
 			}
 			int customer_id = Conversions.ToInteger(dlg.customer_id);
-			if (global::w.e.F(customer_id)) {
+			if (global::w.EtcFunction.F(customer_id)) {
 				dlg.Visible = false;
 				DispVisitorList();
-				global::w.e.xin(customer_id);
-				global::w.e.ShowNotice(((string)global::g.kk.agrj()));
+				global::w.EtcFunction.xin(customer_id);
+				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrj()));
 			} else {
-				global::w.e.ShowNotice(((string)global::g.kk.agrj()));
+				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrj()));
 				DispVisitorList();
 			}
 			if (listFlag) {
-				global::w.e.a(AddedKarteNoList_at_AddButton);
+				global::w.EtcFunction.a(AddedKarteNoList_at_AddButton);
 			}
 			if (global::w.ag.xix()) {
-				global::w.e.xgb(Conversions.ToInteger(dlg.customer_id));
+				global::w.EtcFunction.xgb(Conversions.ToInteger(dlg.customer_id));
 			}
 			if (global::w.ag.xjc()) {
 				try {
@@ -913,7 +913,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.e.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
+						global::w.EtcFunction.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -929,7 +929,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.e.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
+						global::w.EtcFunction.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -961,7 +961,7 @@ namespace EvviZo
 					List<string> karteNos = GetNextKarteNoList(customer_id, pet_name_list.Count);
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
 						string karte_no = karteNos[idx];
-						com.CommandText = global::w.e.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.EtcFunction.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();
@@ -1022,7 +1022,7 @@ namespace EvviZo
 		private string BuildInsertCustomerSql(string cust_no, string cust_name_family, string cust_name_first)
 		{
 			System.Text.StringBuilder sb = new System.Text.StringBuilder();
-			int clinic_no = global::w.e.GetClinicNo();
+			int clinic_no = global::w.EtcFunction.GetClinicNo();
 			sb.Append(((string)global::g.kk.zej()) + global::w.ac.TBL_CUSTDATA);
 			sb.Append((string)global::g.kk.aarv());
 			sb.Append((string)global::g.kk.zgb());
@@ -1671,7 +1671,7 @@ namespace EvviZo
 			hosp.a = !Information.IsDBNull(row[(string)global::g.kk.aclx()]) ? Conversions.ToString(row[(string)global::g.kk.aclx()]) : "";
 			DialogHospAddEdit dlg = new DialogHospAddEdit(hosp, true);
 			if (dlg.ShowDialog() == System.Windows.Forms.DialogResult.OK && UpdateHosp(hosp)) {
-				global::w.e.ShowNotice(hosp.pet_name + ((string)global::g.kk.agqm()));
+				global::w.EtcFunction.ShowNotice(hosp.pet_name + ((string)global::g.kk.agqm()));
 				DispHospList();
 			}
 		}
@@ -1803,7 +1803,7 @@ namespace EvviZo
 
 		private void c1tab_reception_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
-			global::w.e.h();
+			global::w.EtcFunction.h();
 
 			if (e.NewIndex == 0) {
 				//受付
@@ -2140,7 +2140,7 @@ namespace EvviZo
 			hosp.deposits = "";
 			DialogHospAddEdit dlg = new DialogHospAddEdit(hosp);
 			if (dlg.ShowDialog() == System.Windows.Forms.DialogResult.OK && InsertHosp(hosp)) {
-				global::w.e.ShowNotice(hosp.pet_name + ((string)global::g.kk.agnz()));
+				global::w.EtcFunction.ShowNotice(hosp.pet_name + ((string)global::g.kk.agnz()));
 				get_HospList();
 				RedrawVisitorListEpark();
 			}
@@ -2190,7 +2190,7 @@ namespace EvviZo
 			editModeButton.Click += btn_Change_Epark_Click;
 			visitorListEditRowRepresentPetId = Conversions.ToInteger(editModeButton.Tag);
 
-			global::w.e.ShowNotice(name + ((string)global::g.kk.agnp()));
+			global::w.EtcFunction.ShowNotice(name + ((string)global::g.kk.agnp()));
 		}
 
 		private void init_editmode_ChangeButton_Epark(C1.Win.C1FlexGrid.C1FlexGrid c1fg)

@@ -64,8 +64,8 @@ namespace EvviZo
         /// <param name="e"></param>
         private void btn_home_Click(object sender, EventArgs e)
         {
-            global::w.e.h();
-            global::w.e.EraseNotice();
+            global::w.EtcFunction.h();
+            global::w.EtcFunction.EraseNotice();
             // The mode is set before FormHiding fires, so the parent reads the new mode when it
             // reacts.
             My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
@@ -79,7 +79,7 @@ namespace EvviZo
         /// <param name="e"></param>
         private void btn_back_Click(object sender, EventArgs e)
         {
-            global::w.e.h();
+            global::w.EtcFunction.h();
             // The back button's Tag holds the mode number of the screen to return to, which is
             // then handed to the main window.
             int fromPage = Conversions.ToInteger(btn_back.Tag);
@@ -402,7 +402,7 @@ namespace EvviZo
             // at 48×48, offset 7,8 inside the button.
             var size = new Size((int)Math.Round((double)(img.Width * MDIParentStart.APPSIZE)), (int)Math.Round((double)(img.Height * MDIParentStart.APPSIZE)));
             var rect = new RectangleF(new Point(7, 8), size);
-            global::w.e.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
+            global::w.EtcFunction.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
         }
 
         // Homeボタンの描画（マウスが乗った時）
@@ -411,7 +411,7 @@ namespace EvviZo
             Bitmap img = EvviZo.My.Resources.Resources.home;
             var size = new Size((int)Math.Round((double)(img.Width * MDIParentStart.APPSIZE)), (int)Math.Round((double)(img.Height * MDIParentStart.APPSIZE)));
             var rect = new RectangleF(new Point(7, 8), size);
-            global::w.e.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
+            global::w.EtcFunction.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
         }
 
         // 戻るボタンの描画（マウスが離れた時）
@@ -420,7 +420,7 @@ namespace EvviZo
             Bitmap img = EvviZo.My.Resources.Resources.icon_return;
             var size = new Size((int)Math.Round((double)(img.Width * MDIParentStart.APPSIZE)), (int)Math.Round((double)(img.Height * MDIParentStart.APPSIZE)));
             var rect = new RectangleF(new Point(7, 8), size);
-            global::w.e.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
+            global::w.EtcFunction.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
         }
 
         // 戻るボタンの描画（マウスが乗った時）
@@ -429,19 +429,19 @@ namespace EvviZo
             Bitmap img = EvviZo.My.Resources.Resources.icon_return;
             var size = new Size((int)Math.Round((double)(img.Width * MDIParentStart.APPSIZE)), (int)Math.Round((double)(img.Height * MDIParentStart.APPSIZE)));
             var rect = new RectangleF(new Point(7, 8), size);
-            global::w.e.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
+            global::w.EtcFunction.DrawImgGradBtn((Button)sender, img, rect, global::w.ac.colorsHomeBtnNormal, global::w.ac.colorsHomeBtnOnMouse);
         }
 
         // 左タブボタンの描画（マウスが離れた時）
         private void CT4IC_01_Left_btn_Selectable_MouseLeave(object sender, EventArgs e)
         {
-            global::w.e.DrawGradTabBtn((Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
+            global::w.EtcFunction.DrawGradTabBtn((Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
         }
 
         // 左タブボタンの描画（マウスが乗った時）
         private void CT4IC_01_Left_btn_Selectable_MouseMove(object sender, MouseEventArgs e)
         {
-            global::w.e.DrawGradTabBtn((Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
+            global::w.EtcFunction.DrawGradTabBtn((Button)sender, global::w.ac.colorsChgBtnNormal, global::w.ac.colorsChgBtnOnMouse, global::w.ac.colorsChgBtnNormalSelect, global::w.ac.colorsChgBtnOnMouseSelect);
         }
 
         /// <summary>
@@ -455,16 +455,16 @@ namespace EvviZo
             {
                 // The reminder tool is only started when its file exists. Otherwise the path is
                 // shown and nothing runs.
-                if (!File.Exists(global::w.e.rqi))
+                if (!File.Exists(global::w.EtcFunction.rqi))
                 {
-                    string msg = "" + global::w.e.rqi + "";
+                    string msg = "" + global::w.EtcFunction.rqi + "";
                     MessageBox.Show(msg, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return;
                 }
                 // The wait cursor is reset in finally, so it is restored after an error as well as
                 // after the launch.
                 this.Cursor = Cursors.WaitCursor;
-                global::w.e.rqx();
+                global::w.EtcFunction.rqx();
             }
             catch (Exception ex)
             {

@@ -229,14 +229,14 @@ namespace EvviZo
 
 		private void LefttabArea_Custinfo_Click(object sender, EventArgs e)
 		{
-			global::w.e.BeforeModeChange();
+			global::w.EtcFunction.BeforeModeChange();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
 		private void ButtonBack_Click(object sender, EventArgs e)
 		{
-			global::w.e.BeforeModeChange();
+			global::w.EtcFunction.BeforeModeChange();
 			global::a.ab.Forms.MDIParentStart.mode = global::a.ab.Forms.MDIParentStart.mode_prev;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}

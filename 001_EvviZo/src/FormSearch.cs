@@ -694,7 +694,7 @@ namespace EvviZo
 			Button btn = (Button)sender;
 			int iRow = Conversions.ToInteger(btn.Tag);
 			string strReserveId = btn.Text.Split(' ')[0];
-			if (!global::w.e.IsValidKarteNo(strReserveId))
+			if (!global::w.EtcFunction.IsValidKarteNo(strReserveId))
 			{
 				MessageBox.Show((string)global::g.kk.agae() + strReserveId + (string)global::g.kk.agaf(), (string)global::g.kk.agag(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
@@ -921,7 +921,7 @@ namespace EvviZo
 			// Sex is compared as the integer from GetSexInt and gets no cancelled-pet suffix,
 			// unlike the other items.
 			case SpecifiedItemIdx.Sex:
-				retPhrase = (string)global::g.kk.afxd() + Conversions.ToString(global::w.e.GetSexInt(searchword)) + (string)global::g.kk.xtr();
+				retPhrase = (string)global::g.kk.afxd() + Conversions.ToString(global::w.EtcFunction.GetSexInt(searchword)) + (string)global::g.kk.xtr();
 				break;
 			case SpecifiedItemIdx.InsNo:
 				retPhrase = (string)global::g.kk.afxe() + (bExactMatch ? ((string)global::g.kk.aaak()) : ((string)global::g.kk.afwy())) + (string)global::g.kk.yff() + searchword + (string)global::g.kk.aarc() + strCheckingCanceledPetsConsult;
@@ -1111,7 +1111,7 @@ namespace EvviZo
 		/// </summary>
 		private void SaveCondition(int pnlIndex, List<SpecifiedItemIdx> arrSpecifiedItemIndexList)
 		{
-			string strCurrentCondition = global::w.e.GetRegValue((string)global::g.kk.zac(), ac.REG_NAME_SEARCHITEMS_APPT, (string)global::g.kk.afvc());
+			string strCurrentCondition = global::w.EtcFunction.GetRegValue((string)global::g.kk.zac(), ac.REG_NAME_SEARCHITEMS_APPT, (string)global::g.kk.afvc());
 			string[] arrSearchItemsApptList = strCurrentCondition.Split(new char[1]
 			{
 				','
@@ -1130,7 +1130,7 @@ namespace EvviZo
 				}
 				while (tbxNo <= 3);
 				arrSearchItemsApptList[pnlIndex] = strConcatenated;
-				global::w.e.SetRegValue((string)global::g.kk.zac(), ac.REG_NAME_SEARCHITEMS_APPT, arrSearchItemsApptList[0] + (string)global::g.kk.zae() + arrSearchItemsApptList[1] + (string)global::g.kk.zae() + arrSearchItemsApptList[2]);
+				global::w.EtcFunction.SetRegValue((string)global::g.kk.zac(), ac.REG_NAME_SEARCHITEMS_APPT, arrSearchItemsApptList[0] + (string)global::g.kk.zae() + arrSearchItemsApptList[1] + (string)global::g.kk.zae() + arrSearchItemsApptList[2]);
 			}
 		}
 
@@ -1648,14 +1648,14 @@ namespace EvviZo
 		/// </summary>
 		private void LefttabArea_simple_Click(object sender, EventArgs e)
 		{
-			global::w.e.BeforeModeChange();
+			global::w.EtcFunction.BeforeModeChange();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
 		private void LefttabArea_Reception_Click(object sender, EventArgs e)
 		{
-			global::w.e.BeforeModeChange();
+			global::w.EtcFunction.BeforeModeChange();
 			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -1665,35 +1665,35 @@ namespace EvviZo
 			Bitmap btnImage = global::EvviZo.My.Resources.Resources.home;
 			// The icon is drawn at offset (7, 8), scaled by APPSIZE. For example, a 32-pixel image
 			// at APPSIZE 1.25 gives 40 pixels.
-			global::w.e.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
+			global::w.EtcFunction.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
 		}
 
 		private void ButtonReturn_MouseMove(object sender, MouseEventArgs e)
 		{
 			Bitmap btnImage = global::EvviZo.My.Resources.Resources.home;
-			global::w.e.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
+			global::w.EtcFunction.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
 		}
 
 		private void ButtonBack_MouseLeave(object sender, EventArgs e)
 		{
 			Bitmap btnImage = global::EvviZo.My.Resources.Resources.icon_return;
-			global::w.e.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
+			global::w.EtcFunction.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
 		}
 
 		private void ButtonBack_MouseMove(object sender, MouseEventArgs e)
 		{
 			Bitmap btnImage = global::EvviZo.My.Resources.Resources.icon_return;
-			global::w.e.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
+			global::w.EtcFunction.DrawImgGradBtn((Button)sender, btnImage, new RectangleF(new Point(7, 8), new Size((int)Math.Round((double)btnImage.Width * MDIParentStart.APPSIZE), (int)Math.Round((double)btnImage.Height * MDIParentStart.APPSIZE))), ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
 		}
 
 		private void LefttabArea_MouseLeave(object sender, EventArgs e)
 		{
-			global::w.e.DrawGradTabBtn((Button)sender, ac.colorsChgBtnNormal, ac.colorsChgBtnOnMouse, ac.colorsChgBtnNormalSelect, ac.colorsChgBtnOnMouseSelect);
+			global::w.EtcFunction.DrawGradTabBtn((Button)sender, ac.colorsChgBtnNormal, ac.colorsChgBtnOnMouse, ac.colorsChgBtnNormalSelect, ac.colorsChgBtnOnMouseSelect);
 		}
 
 		private void LefttabArea_MouseMove(object sender, MouseEventArgs e)
 		{
-			global::w.e.DrawGradTabBtn((Button)sender, ac.colorsChgBtnNormal, ac.colorsChgBtnOnMouse, ac.colorsChgBtnNormalSelect, ac.colorsChgBtnOnMouseSelect);
+			global::w.EtcFunction.DrawGradTabBtn((Button)sender, ac.colorsChgBtnNormal, ac.colorsChgBtnOnMouse, ac.colorsChgBtnNormalSelect, ac.colorsChgBtnOnMouseSelect);
 		}
 
 		/// <summary>
@@ -1702,7 +1702,7 @@ namespace EvviZo
 		/// </summary>
 		private void ButtonDbRegist_Click(object sender, EventArgs e)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}

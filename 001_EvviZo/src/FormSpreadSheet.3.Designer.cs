@@ -23,7 +23,7 @@ namespace EvviZo {
             string msg = "";
 
             // Yyyymm項目のバリチェック
-            if (global::w.e.a(txbYyyyMm.Text, ref msg)) {
+            if (global::w.EtcFunction.a(txbYyyyMm.Text, ref msg)) {
                 txbYyyyMm.Text = Conversions.ToDate(txbYyyyMm.Text).ToString((string)global::g.kk.ydn());
                 K(false);
             }
@@ -52,7 +52,7 @@ namespace EvviZo {
             if (!Conversions.ToBoolean(flexGrid[e.Row, (string)global::g.kk.aefc()])) {
                 if (e.Row % 2 == 0) {
                     if (Operators.CompareString(flexGrid.Cols[e.Col].Name, (string)global::g.kk.yjk(), false) == 0 &&
-                        Conversions.ToInteger(global::w.e.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
+                        Conversions.ToInteger(global::w.EtcFunction.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
                         e.Style = flexGrid.Styles[rae];
                     }
                 }
@@ -62,7 +62,7 @@ namespace EvviZo {
                     if (Operators.CompareString(cname1, (string)global::g.kk.aeee(), false) == 0) {
                         object item = flexGrid[e.Row, e.Col];
                         if (item != null) {
-                            int UTIWAKE = Conversions.ToInteger(global::w.e.CastNumericFromCurrencyStr(Conversions.ToString(item)));
+                            int UTIWAKE = Conversions.ToInteger(global::w.EtcFunction.CastNumericFromCurrencyStr(Conversions.ToString(item)));
 
                             if (UTIWAKE > 0) {
                                 e.Style = flexGrid.Styles[raa];
@@ -112,7 +112,7 @@ namespace EvviZo {
             string cname = flexGrid.Cols[e.Col].Name;
 
             if (Operators.CompareString(cname, (string)global::g.kk.aeev(), false) == 0) {
-                if (Conversions.ToInteger(global::w.e.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
+                if (Conversions.ToInteger(global::w.EtcFunction.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
                     e.Style = flexGrid.Styles[rag];
                 }
             }
@@ -153,7 +153,7 @@ namespace EvviZo {
         }
 
         private void ButtonMode_GotFocus(object sender, EventArgs e) {
-            global::w.e.h();
+            global::w.EtcFunction.h();
 
             if (raw != null) {
                 raw.UseVisualStyleBackColor = true;
@@ -206,7 +206,7 @@ namespace EvviZo {
         }
 
         private void btnShosai_GotFocus(object sender, EventArgs e) {
-            global::w.e.h();
+            global::w.EtcFunction.h();
 
             if (rax != null) {
                 rax.UseVisualStyleBackColor = true;

@@ -5,7 +5,7 @@ using System.Drawing;
 using System.Windows.Forms;
 using static g.CommonData;
 using ColorSettings = global::w.ac;
-using GradButton = global::w.e;
+using GradButton = global::w.EtcFunction;
 
 namespace EvviZo
 {

@@ -62,7 +62,7 @@ namespace EvviZo
                     ((IDisposable)Pstream).Dispose();
                 }
 
-                global::w.e.ShowNotice(kk.aerp());
+                global::w.EtcFunction.ShowNotice(kk.aerp());
             }
             catch (Exception ex)
             {
@@ -118,7 +118,7 @@ namespace EvviZo
                     ((IDisposable)Pstream).Dispose();
                 }
 
-                global::w.e.ShowNotice(kk.aerl());
+                global::w.EtcFunction.ShowNotice(kk.aerl());
             }
             catch (Exception ex)
             {
@@ -162,7 +162,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aeqq());
+                global::w.EtcFunction.ShowNotice(kk.aeqq());
         }
 
         private void rde(DialogPrintSettingSpreadSheet PRT_sett)
@@ -183,7 +183,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aeqq());
+                global::w.EtcFunction.ShowNotice(kk.aeqq());
         }
 
         private void x(DialogPrintSettingSpreadSheet PRT_sett)
@@ -204,7 +204,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aeqq());
+                global::w.EtcFunction.ShowNotice(kk.aeqq());
         }
 
         private void c(DialogPrintSettingSpreadSheet PRT_sett)
@@ -225,7 +225,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aeqd());
+                global::w.EtcFunction.ShowNotice(kk.aeqd());
         }
 
         private void PrintReport_g(DialogPrintSettingSpreadSheet PRT_sett)
@@ -246,7 +246,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aeqd());
+                global::w.EtcFunction.ShowNotice(kk.aeqd());
         }
 
         private void F(DialogPrintSettingSpreadSheet PRT_sett)
@@ -267,7 +267,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aepw());
+                global::w.EtcFunction.ShowNotice(kk.aepw());
         }
 
         private void b(DialogPrintSettingSpreadSheet PRT_sett)
@@ -289,7 +289,7 @@ namespace EvviZo
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
             {
-                global::w.e.ShowNotice(kk.aepw());
+                global::w.EtcFunction.ShowNotice(kk.aepw());
             }
         }
 
@@ -311,7 +311,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aepb());
+                global::w.EtcFunction.ShowNotice(kk.aepb());
         }
 
         private void rgk(DialogPrintSettingSpreadSheet PRT_sett)
@@ -342,7 +342,7 @@ namespace EvviZo
             }
 
             if (successflag)
-                global::w.e.ShowNotice(kk.aepb());
+                global::w.EtcFunction.ShowNotice(kk.aepb());
         }
 
         private void W(DialogPrintSettingSpreadSheet PRT_sett)
@@ -373,7 +373,7 @@ namespace EvviZo
             }
 
             if (successflag)
-                global::w.e.ShowNotice(kk.aeoo());
+                global::w.EtcFunction.ShowNotice(kk.aeoo());
         }
 
         private void h(DialogPrintSettingSpreadSheet PRT_sett)
@@ -394,7 +394,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 9.9d, 10.9d))
-                global::w.e.ShowNotice(kk.aeoh());
+                global::w.EtcFunction.ShowNotice(kk.aeoh());
         }
 
         private void PrintReport_e(DialogPrintSettingSpreadSheet PRT_sett)
@@ -415,7 +415,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 9.9d, 10.9d))
-                global::w.e.ShowNotice(kk.ype() + rcc + kk.aeoe());
+                global::w.EtcFunction.ShowNotice(kk.ype() + rcc + kk.aeoe());
         }
 
         private void v(DialogPrintSettingSpreadSheet PRT_sett)
@@ -436,7 +436,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 7.8d, 7.8d))
-                global::w.e.ShowNotice(kk.aent());
+                global::w.EtcFunction.ShowNotice(kk.aent());
         }
 
         internal void H(DialogPrintSettingSpreadSheet PRT_sett)
@@ -458,7 +458,7 @@ namespace EvviZo
 
             if (a(PRT_sett, c1r, 5d, 7.8d))
             {
-                global::w.e.ShowNotice(kk.aeml());
+                global::w.EtcFunction.ShowNotice(kk.aeml());
             }
         }
 
@@ -480,12 +480,12 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 5d, 7.8d))
-                global::w.e.ShowNotice(kk.aemf());
+                global::w.EtcFunction.ShowNotice(kk.aemf());
         }
 
         private void rgm(object sender, EventArgs e)
         {
-            if (!global::w.e.CheckLicense(true))
+            if (!global::w.EtcFunction.CheckLicense(true))
             {
                 return;
             }
@@ -495,7 +495,7 @@ namespace EvviZo
             if (result == DialogResult.Yes)
             {
                 xcp();
-                global::w.e.ShowNotice(kk.aell());
+                global::w.EtcFunction.ShowNotice(kk.aell());
             }
         }
 
@@ -511,7 +511,7 @@ namespace EvviZo
             string err = "";
             if (Operators.CompareString(obj.Text, "", false) != 0)
             {
-                if (global::w.e.a(obj.Text, ref err))
+                if (global::w.EtcFunction.a(obj.Text, ref err))
                 {
                     obj.Text = Conversions.ToDate(obj.Text).ToString(kk.ydn());
                     rbe = "";
@@ -571,7 +571,7 @@ namespace EvviZo
             string err = "";
             if (Operators.CompareString(obj.Text, "", false) != 0)
             {
-                if (global::w.e.a(obj.Text, ref err))
+                if (global::w.EtcFunction.a(obj.Text, ref err))
                 {
                     obj.Text = Conversions.ToDate(obj.Text).ToString(kk.ydn());
                     rbe = "";

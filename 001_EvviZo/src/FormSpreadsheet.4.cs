@@ -10,7 +10,7 @@ using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using Resources = g.kk;
-using GeneralUtils = global::w.e;
+using GeneralUtils = global::w.EtcFunction;
 using Tables = App.Settings.AppConfig;
 
 namespace EvviZo

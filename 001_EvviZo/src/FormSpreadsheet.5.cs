@@ -283,7 +283,7 @@ namespace EvviZo {
                 // escapes the per-row catches lands below, before Save, so no file is written at
                 // all.
                 book.Save(fileName);
-                global::w.e.ShowNotice((string)global::g.kk.aedz());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aedz());
             }
             catch (System.Exception ex) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
@@ -415,7 +415,7 @@ namespace EvviZo {
                 }
                 // Save runs only when nothing escaped the per-row catches.
                 book.Save(fileName);
-                global::w.e.ShowNotice((string)global::g.kk.aedm());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aedm());
             }
             catch (System.Exception ex) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
@@ -512,7 +512,7 @@ namespace EvviZo {
                 // The file is saved once all lines have been tried; lines that failed are simply
                 // missing from it.
                 book.Save(fileName);
-                global::w.e.ShowNotice((string)global::g.kk.aedm());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aedm());
             }
             catch (System.Exception ex) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);

@@ -86,7 +86,7 @@ namespace EvviZo
                     }
                 }
 
-                e.ShowNotice((string)global::g.kk.aeid());
+                EtcFunction.ShowNotice((string)global::g.kk.aeid());
             }
             catch (Exception ex)
             {
@@ -299,7 +299,7 @@ namespace EvviZo
                             }
                         }
 
-                        e.ShowNotice((string)global::g.kk.aeia());
+                        EtcFunction.ShowNotice((string)global::g.kk.aeia());
                     }
                     catch (Exception ex)
                     {

@@ -131,7 +131,7 @@ namespace EvviZo {
 				
 				book.Save(fileName);
 				
-				global::w.e.ShowNotice(global::g.ResourceStrings.aebu());
+				global::w.EtcFunction.ShowNotice(global::g.ResourceStrings.aebu());
 				
 				
 			} catch (Exception ex2) {
@@ -163,7 +163,7 @@ namespace EvviZo {
 		private void FlushErrorLog()
 		{
 			if (this.rdd != null) {
-				global::w.e.xho(this.rdd.ToString());
+				global::w.EtcFunction.xho(this.rdd.ToString());
 				this.rdd.Clear();
 				this.rdd = null;
 			}

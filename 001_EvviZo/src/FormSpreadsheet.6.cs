@@ -140,7 +140,7 @@ namespace EvviZo
                 // The save happens only after every row has been tried. If the path cannot be
                 // written, the outer catch handles it and no notice is shown.
                 newInformation.Save(f);
-                e.ShowNotice((string)kk.aedj());
+                EtcFunction.ShowNotice((string)kk.aedj());
             }
             catch (Exception ex)
             {
@@ -210,7 +210,7 @@ namespace EvviZo
                     }
                 }
                 newInformation.Save(f);
-                e.ShowNotice((string)kk.aecg());
+                EtcFunction.ShowNotice((string)kk.aecg());
             }
             catch (Exception ex)
             {
@@ -272,7 +272,7 @@ namespace EvviZo
                     }
                 }
                 newInformation.Save(f);
-                e.ShowNotice((string)kk.aecl());
+                EtcFunction.ShowNotice((string)kk.aecl());
             }
             catch (Exception ex)
             {
@@ -340,7 +340,7 @@ namespace EvviZo
                 }
                 newInformation.Save(f);
                 // This uses the same notice text as the sales export.
-                e.ShowNotice((string)kk.aecg());
+                EtcFunction.ShowNotice((string)kk.aecg());
             }
             catch (Exception ex)
             {
@@ -427,7 +427,7 @@ namespace EvviZo
                     }
                 }
                 newInformation.Save(f);
-                e.ShowNotice((string)kk.aebz());
+                EtcFunction.ShowNotice((string)kk.aebz());
             }
             catch (Exception ex)
             {

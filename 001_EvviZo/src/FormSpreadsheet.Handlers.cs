@@ -341,7 +341,7 @@ namespace EvviZo
 			DialogPck7Closing.Result result = new DialogPck7Closing().showDialog();
 			if (result == DialogPck7Closing.Result.MoveSpecList)
 			{
-				global::w.e.h();
+				global::w.EtcFunction.h();
 				global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
 				HideForm(sender, e);
 				return;

@@ -102,7 +102,7 @@ public partial class FormSpreadsheet
 	{
 		if (builder != null)
 		{
-			global::w.e.xho(builder.ToString());
+			global::w.EtcFunction.xho(builder.ToString());
 			builder = null;
 		}
 	}

@@ -138,7 +138,7 @@ namespace EvviZo
 
                     // The completion notice appears only when writing and closing finished without
                     // an exception escaping to the handler below.
-                    global::w.e.ShowNotice((string)global::g.kk.aeid());
+                    global::w.EtcFunction.ShowNotice((string)global::g.kk.aeid());
                 }
                 catch (System.Exception fileError)
                 {
@@ -341,7 +341,7 @@ namespace EvviZo
                 }
 
                 // The notice appears only when no exception reached the outer handler.
-                global::w.e.ShowNotice((string)global::g.kk.aess());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aess());
             }
             catch (System.Exception fileError)
             {
@@ -421,7 +421,7 @@ namespace EvviZo
                 }
 
                 // wT shows this same notice text, aecg, on success.
-                global::w.e.ShowNotice((string)global::g.kk.aecg());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aecg());
             }
             catch (System.Exception fileError)
             {
@@ -495,7 +495,7 @@ namespace EvviZo
                 }
 
                 // The notice appears only when no exception reached the outer handler.
-                global::w.e.ShowNotice((string)global::g.kk.aerx());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aerx());
             }
             catch (System.Exception fileError)
             {
@@ -570,7 +570,7 @@ namespace EvviZo
                 }
 
                 // This notice text is shared with wR.
-                global::w.e.ShowNotice((string)global::g.kk.aecg());
+                global::w.EtcFunction.ShowNotice((string)global::g.kk.aecg());
             }
             catch (System.Exception fileError)
             {

@@ -108,10 +108,10 @@ namespace EvviZo
                     // request. DoEvents keeps the form responsive while this thread blocks.
                     AloReadCom.RtsEnable = false;
                     Application.DoEvents();
-                    e.Sleep(50L);
+                    EtcFunction.Sleep(50L);
                     AloReadCom.RtsEnable = true;
                     Application.DoEvents();
-                    e.Sleep(50L);
+                    EtcFunction.Sleep(50L);
                     AloReadCom.Write(data.ToArray(), 0, data.Count);
                     // The flag is cleared only after Write, so an acknowledgement that arrives
                     // before this line is overwritten and the wait below runs to its full timeout.
@@ -121,7 +121,7 @@ namespace EvviZo
                     // to see a frame ending in ETX. On timeout the next entry is requested anyway.
                     while (!AloAckRec)
                     {
-                        e.Sleep(100L);
+                        EtcFunction.Sleep(100L);
                         j = unchecked(j + 1);
                         if (j > 9)
                         {

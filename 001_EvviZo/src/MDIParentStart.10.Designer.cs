@@ -52,7 +52,7 @@ namespace EvviZo
                 {
                     termDate = termParts[0];
                     displayCount = termParts[1];
-                    e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
+                    EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
                 }
             }
             catch (Exception)
@@ -338,12 +338,12 @@ namespace EvviZo
 
             if (Information.IsDate(termDate) && Information.IsNumeric(displayCount))
             {
-                string storedValue = e.GetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, "");
+                string storedValue = EtcFunction.GetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, "");
                 string[] storedParts = Strings.Split(storedValue, kk.zae());
 
                 if (string.Compare(storedValue, "", false) == 0 || storedParts.Length < 3 || !Information.IsDate(storedParts[0]) || !Information.IsNumeric(storedParts[1]) || !Information.IsNumeric(storedParts[2]))
                 {
-                    e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
+                    EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
                     string[] resetParts = { termDate, displayCount, kk.ylh() };
                     storedParts = resetParts;
                 }
@@ -357,7 +357,7 @@ namespace EvviZo
                     if (dateChange != 0)
                     {
                         shownCount = kk.ylh();
-                        e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
+                        EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
                     }
 
                     long daysLeft = DateAndTime.DateDiff(DateInterval.Day, DateAndTime.Today, Conversions.ToDate(termDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
@@ -367,7 +367,7 @@ namespace EvviZo
                         {
                             shownCount = Conversions.ToString(checked(Conversions.ToInteger(shownCount) + 1));
                             string[] newValue = { termDate, kk.zae(), displayCount, kk.zae(), shownCount };
-                            e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, string.Concat(newValue));
+                            EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, string.Concat(newValue));
                             canDisplay = true;
                         }
                         else
@@ -382,7 +382,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
+                    EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termDate + kk.zae() + displayCount + kk.achw());
                     canDisplay = true;
                 }
             }
@@ -405,12 +405,12 @@ namespace EvviZo
 
                 if (Information.IsDate(startDate) && Information.IsDate(endDate) && Information.IsNumeric(displayCount))
                 {
-                    string storedValue = e.GetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, "");
+                    string storedValue = EtcFunction.GetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, "");
                     string[] storedParts = Strings.Split(storedValue, kk.zae());
 
                     if (string.Compare(storedValue, "", false) == 0 || this.IsStoredTermInvalid(storedParts))
                     {
-                        e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termRange + kk.zae() + displayCount + kk.achw());
+                        EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termRange + kk.zae() + displayCount + kk.achw());
                         string[] resetParts = { termRange, displayCount, kk.ylh() };
                         storedParts = resetParts;
                     }
@@ -418,7 +418,7 @@ namespace EvviZo
                     string storedRange = storedParts[0];
                     if (string.Compare(storedRange, termRange, false) != 0)
                     {
-                        e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termRange + kk.zae() + displayCount + kk.achw());
+                        EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, termRange + kk.zae() + displayCount + kk.achw());
                         storedParts = new string[] { termRange, displayCount, kk.ylh() };
                     }
 
@@ -439,7 +439,7 @@ namespace EvviZo
                     {
                         shownCount = checked(shownCount + 1);
                         string[] newValue = { termRange, kk.zae(), displayCount, kk.zae(), Conversions.ToString(shownCount) };
-                        e.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, string.Concat(newValue));
+                        EtcFunction.SetRegValue(kk.zac(), ac.REG_NAME_NEWS_TERM, string.Concat(newValue));
                         canDisplay = true;
                     }
                     else

@@ -303,7 +303,7 @@ namespace EvviZo
 			// before the work starts.
 			if (ag.xjk())
 			{
-				e.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
+				EtcFunction.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
 				rju.AddLog(kk.abpz());
 				// ag.I() runs before the guarded call, so it is not covered by the message box
 				// below.
@@ -312,7 +312,7 @@ namespace EvviZo
 				{
 					// A failure here is shown to the user and cleared instead of being thrown.
 					// Startup goes on after this.
-					e.xhl();
+					EtcFunction.xhl();
 				}
 				catch (Exception ex)
 				{

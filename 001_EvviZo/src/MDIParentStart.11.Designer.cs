@@ -377,7 +377,7 @@ namespace EvviZo
 
 				if (dtWork.Rows.Count > 0)
 				{
-					switch (global::w.e.xet())
+					switch (global::w.EtcFunction.xet())
 					{
 						case global::w.ac.ProductType.Light:
 						case global::w.ac.ProductType.Standard:

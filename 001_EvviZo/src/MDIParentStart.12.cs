@@ -229,14 +229,14 @@ namespace EvviZo
 				AppConst.DatabaseServer = Conversions.ToString(global::g.kk.yex());
 				try
 				{
-					_appSize = Conversions.ToSingle(global::w.e.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
+					_appSize = Conversions.ToSingle(global::w.EtcFunction.GetRegValue((string)global::g.kk.zac(), AppConst.REG_NAME_APPSIZE, "1"));
 				}
 				catch (Exception)
 				{
 					// Without the setting the screen keeps its designed size.
 				}
 				_isServer = IsServer;
-				_productKind = global::w.e.xet();
+				_productKind = global::w.EtcFunction.xet();
 				SetSplashProgress(1);
 				GetOtherVersionSetting();
 				CheckOsSetting();
@@ -466,7 +466,7 @@ namespace EvviZo
 		/// <summary>
 		/// サーバーPCで起動しているとき true。
 		/// </summary>
-		internal static bool IsServer => global::w.e.IsServerPC();
+		internal static bool IsServer => global::w.EtcFunction.IsServerPC();
 
 		private void Timer1_Tick(object sender, EventArgs e)
 		{

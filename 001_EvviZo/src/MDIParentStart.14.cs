@@ -46,7 +46,7 @@ namespace EvviZo
 
 			internal static void AddErrorLog(string message)
 			{
-				global::w.e.xho(message);
+				global::w.EtcFunction.xho(message);
 			}
 
 			// The birthday written out as a long date ("" when it is no date).

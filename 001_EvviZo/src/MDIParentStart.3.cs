@@ -341,7 +341,7 @@ namespace EvviZo
 			bool bRet = false;
 			// An explicit registry value overrides the OS-version check; when empty, only Windows
 			// 6.1 gives true.
-			string s = global::w.e.GetRegValue(global::g.kk.zac(), ac.wB, "");
+			string s = global::w.EtcFunction.GetRegValue(global::g.kk.zac(), ac.wB, "");
 
 			if (Operators.CompareString(s, "", false) == 0)
 			{
@@ -394,7 +394,7 @@ namespace EvviZo
 		{
 			int nRet = 200;
 
-			string s = global::w.e.GetRegValue(global::g.kk.zac(), global::w.ac.wU, global::g.kk.aago());
+			string s = global::w.EtcFunction.GetRegValue(global::g.kk.zac(), global::w.ac.wU, global::g.kk.aago());
 
 			if (Operators.CompareString(s, global::g.kk.aago(), false) == 0)
 			{
@@ -432,7 +432,7 @@ namespace EvviZo
 			if (rkz.Count > 2 && rkz[rkz.Count - 2] == 13 & rkz[rkz.Count - 1] == 10)
 			{
 				rla = Encoding.GetEncoding(global::g.kk.adnr()).GetString(rkz.ToArray());
-				global::w.e.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rla);
+				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rla);
 				if (rla.StartsWith(global::g.kk.adnv()))
 				{
 					// DataReceived runs on a worker thread, so display work is marshalled to the
@@ -459,7 +459,7 @@ namespace EvviZo
 			if (rlb.Count > 2 && rlb[rlb.Count - 2] == 13 & rlb[rlb.Count - 1] == 10)
 			{
 				rlc = Encoding.GetEncoding(global::g.kk.adnr()).GetString(rlb.ToArray());
-				global::w.e.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rlc);
+				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rlc);
 				if (rlc.StartsWith(global::g.kk.adnu()))
 				{
 					Invoke(new Delegate_DispCalling(this.wm), rlc);

@@ -108,7 +108,7 @@ namespace EvviZo
                     keyName = (string)global::g.kk.aaai();
                     @as.CommandText = (string)global::g.kk.abqg() + global::w.ac.MST_ND + (string)global::g.kk.abqh() + keyName + (string)global::g.kk.acmv();
                     @as.ExecuteNonQuery();
-                    string regValue = global::w.e.GetRegValue((string)global::g.kk.aanp(), (string)global::g.kk.aagr(), (string)global::g.kk.aahl());
+                    string regValue = global::w.EtcFunction.GetRegValue((string)global::g.kk.aanp(), (string)global::g.kk.aagr(), (string)global::g.kk.aahl());
                     string target = regValue;
                     if (!(Operators.CompareString(target, (string)global::g.kk.zpw(), false) == 0
                         || Operators.CompareString(target, (string)global::g.kk.zsx(), false) == 0

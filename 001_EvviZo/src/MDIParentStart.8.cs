@@ -272,7 +272,7 @@ namespace EvviZo
 				{
 					// The file is read outside the try block, so a read error here is thrown to
 					// the caller rather than turned into false.
-					fileData1 = e.xfj(filePath1);
+					fileData1 = EtcFunction.xfj(filePath1);
 					// This fragment refers to a parameter that is only added later, when fileData1
 					// is not null. The two checks must stay paired: a file that exists always gets
 					// both the fragment and the parameter, and a file that is absent gets neither.
@@ -280,102 +280,102 @@ namespace EvviZo
 				}
 				if (File.Exists(filePath2))
 				{
-					fileData2 = e.xfj(filePath2);
+					fileData2 = EtcFunction.xfj(filePath2);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyc()));
 				}
 				if (File.Exists(filePath3))
 				{
-					fileData3 = e.xfj(filePath3);
+					fileData3 = EtcFunction.xfj(filePath3);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyd()));
 				}
 				if (File.Exists(filePath4))
 				{
-					fileData4 = e.xfj(filePath4);
+					fileData4 = EtcFunction.xfj(filePath4);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abye()));
 				}
 				if (File.Exists(filePath5))
 				{
-					fileData5 = e.xfj(filePath5);
+					fileData5 = EtcFunction.xfj(filePath5);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyf()));
 				}
 				if (File.Exists(filePath6))
 				{
-					fileData6 = e.xfj(filePath6);
+					fileData6 = EtcFunction.xfj(filePath6);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyg()));
 				}
 				if (File.Exists(filePath7))
 				{
-					fileData7 = e.xfj(filePath7);
+					fileData7 = EtcFunction.xfj(filePath7);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyh()));
 				}
 				if (File.Exists(filePath8))
 				{
-					fileData8 = e.xfj(filePath8);
+					fileData8 = EtcFunction.xfj(filePath8);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyi()));
 				}
 				if (File.Exists(filePath9))
 				{
-					fileData9 = e.xfj(filePath9);
+					fileData9 = EtcFunction.xfj(filePath9);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyj()));
 				}
 				if (File.Exists(filePath10))
 				{
-					fileData10 = e.xfj(filePath10);
+					fileData10 = EtcFunction.xfj(filePath10);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyk()));
 				}
 				if (File.Exists(filePath11))
 				{
-					fileData11 = e.xfj(filePath11);
+					fileData11 = EtcFunction.xfj(filePath11);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyl()));
 				}
 				if (File.Exists(filePath12))
 				{
-					fileData12 = e.xfj(filePath12);
+					fileData12 = EtcFunction.xfj(filePath12);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abym()));
 				}
 				if (File.Exists(filePath13))
 				{
-					fileData13 = e.xfj(filePath13);
+					fileData13 = EtcFunction.xfj(filePath13);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyn()));
 				}
 				if (File.Exists(filePath14))
 				{
-					fileData14 = e.xfj(filePath14);
+					fileData14 = EtcFunction.xfj(filePath14);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyo()));
 				}
 				if (File.Exists(filePath15))
 				{
-					fileData15 = e.xfj(filePath15);
+					fileData15 = EtcFunction.xfj(filePath15);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyp()));
 				}
 				if (File.Exists(filePath16))
 				{
-					fileData16 = e.xfj(filePath16);
+					fileData16 = EtcFunction.xfj(filePath16);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyq()));
 				}
 				if (File.Exists(filePath17))
 				{
-					fileData17 = e.xfj(filePath17);
+					fileData17 = EtcFunction.xfj(filePath17);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyr()));
 				}
 				if (File.Exists(filePath18))
 				{
-					fileData18 = e.xfj(filePath18);
+					fileData18 = EtcFunction.xfj(filePath18);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abys()));
 				}
 				if (File.Exists(filePath19))
 				{
-					fileData19 = e.xfj(filePath19);
+					fileData19 = EtcFunction.xfj(filePath19);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyt()));
 				}
 				if (File.Exists(filePath20))
 				{
-					fileData20 = e.xfj(filePath20);
+					fileData20 = EtcFunction.xfj(filePath20);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyu()));
 				}
 				if (File.Exists(filePath21))
 				{
-					fileData21 = e.xfj(filePath21);
+					fileData21 = EtcFunction.xfj(filePath21);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyv()));
 				}
 				// Neither a value nor a file was found, so no statement is sent and the call

@@ -364,7 +364,7 @@ namespace EvviZo
                         }
                     }
 
-                    w.e.Sleep(100L);
+                    w.EtcFunction.Sleep(100L);
                     attempt += 1;
                 }
                 while (attempt <= 30);
@@ -395,7 +395,7 @@ namespace EvviZo
                             }
                         }
 
-                        w.e.Sleep(100L);
+                        w.EtcFunction.Sleep(100L);
                         resultAttempt += 1;
                     }
                     while (resultAttempt <= 30);
@@ -456,12 +456,12 @@ namespace EvviZo
         {
             bool result = false;
             string dateText = this.F(text, g.kk.acij());
-            string storedDate = w.e.GetRegValue(g.kk.zac(), w.ac.w5, "");
+            string storedDate = w.EtcFunction.GetRegValue(g.kk.zac(), w.ac.w5, "");
             if (string.IsNullOrEmpty(dateText) || !Microsoft.VisualBasic.Information.IsDate(dateText))
             {
                 if (string.IsNullOrEmpty(storedDate))
                 {
-                    w.e.SetRegValue(g.kk.zac(), w.ac.w5, "");
+                    w.EtcFunction.SetRegValue(g.kk.zac(), w.ac.w5, "");
                 }
 
                 result = true;
@@ -476,7 +476,7 @@ namespace EvviZo
                 if (days > 0L)
                 {
                     this.rnd(text);
-                    w.e.SetRegValue(g.kk.zac(), w.ac.w5, dateText);
+                    w.EtcFunction.SetRegValue(g.kk.zac(), w.ac.w5, dateText);
                     result = true;
                 }
                 else if (days == 0L)
@@ -491,7 +491,7 @@ namespace EvviZo
             else
             {
                 this.rnd(text);
-                w.e.SetRegValue(g.kk.zac(), w.ac.w5, dateText);
+                w.EtcFunction.SetRegValue(g.kk.zac(), w.ac.w5, dateText);
                 result = true;
             }
 

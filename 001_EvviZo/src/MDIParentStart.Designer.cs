@@ -12,10 +12,10 @@ namespace EvviZo
     {
         private void Wn()
         {
-            m_mac_or_ip_addr = e.z();
+            m_mac_or_ip_addr = EtcFunction.z();
             if (Operators.CompareString(m_mac_or_ip_addr, "", false) == 0)
             {
-                m_mac_or_ip_addr = e.q();
+                m_mac_or_ip_addr = EtcFunction.q();
             }
 
             var nicknameTable = new DataTable();
@@ -35,10 +35,10 @@ namespace EvviZo
             }
             else
             {
-                m_pc_nickname = e.GetPcName();
+                m_pc_nickname = EtcFunction.GetPcName();
             }
 
-            e.SetRegValue_System((string)g.kk.advs(), m_mac_or_ip_addr + g.kk.zae() + m_pc_nickname);
+            EtcFunction.SetRegValue_System((string)g.kk.advs(), m_mac_or_ip_addr + g.kk.zae() + m_pc_nickname);
 
             var connection = new SqlConnection(ac.Q);
             try
@@ -79,7 +79,7 @@ namespace EvviZo
 
         private void Wk()
         {
-            if (!e.IsServerPC())
+            if (!EtcFunction.IsServerPC())
             {
                 return;
             }
@@ -114,7 +114,7 @@ namespace EvviZo
                 readConnection?.Dispose();
             }
 
-            string currentId = e.z();
+            string currentId = EtcFunction.z();
             if (Operators.CompareString(storedId, "", false) == 0)
             {
                 var insertConnection = new SqlConnection(ac.Q);
@@ -179,7 +179,7 @@ namespace EvviZo
             string rawKarteNo = karteNo;
             var separators = new char[] { '\0' };
             karteNo = rawKarteNo.TrimEnd(separators);
-            if (!e.ExistKarteNo(karteNo))
+            if (!EtcFunction.ExistKarteNo(karteNo))
             {
                 var connection = new SqlConnection(ac.Q);
                 try
@@ -226,7 +226,7 @@ namespace EvviZo
                 }
             }
 
-            e.c(rjm.w);
+            EtcFunction.c(rjm.w);
         }
 
         private void wa(string custNo)

@@ -86,7 +86,7 @@ namespace EvviZo
             string userId = "";
             // The registry value takes precedence. The resource file is consulted only when the
             // registry value is empty.
-            var UserId = w.e.GetRegValue((string)g.kk.abou(), (string)g.kk.abov(), "");
+            var UserId = w.EtcFunction.GetRegValue((string)g.kk.abou(), (string)g.kk.abov(), "");
             if (UserId != "")
             {
                 userId = UserId;

@@ -557,7 +557,7 @@ namespace EvviZo
             {
                 if (global::w.ag.xks())
                 {
-                    global::w.e.j();
+                    global::w.EtcFunction.j();
                 }
             }
             catch (Exception)

@@ -1,13 +1,13 @@
 namespace EvviZo
 {
     /// <summary>
-    /// The registry helper under the name DialogPrintSettingSpreadSheet uses: settings under the program's key (w.e).
+    /// The registry helper under the name DialogPrintSettingSpreadSheet uses: settings under the program's key (w.EtcFunction).
     /// </summary>
     internal static class RegistryUtil
     {
         internal static void SaveSetting(string section, string name, string value)
         {
-            global::w.e.SetRegValue(section, name, value);
+            global::w.EtcFunction.SetRegValue(section, name, value);
         }
     }
 }

@@ -1,20 +1,20 @@
 namespace EvviZo
 {
     /// <summary>
-    /// The helper class w.e under the name FormBizVisitCount uses.
+    /// The helper class w.EtcFunction under the name FormBizVisitCount uses.
     /// </summary>
     internal static class TSD_COMMON_FUNCTION
     {
-        // Leaving the screen: what every screen does before it hands back (w.e.h).
+        // Leaving the screen: what every screen does before it hands back (w.EtcFunction.h).
         internal static void slback()
         {
-            global::w.e.h();
+            global::w.EtcFunction.h();
         }
 
         // A typed date: true when it reads as a date, else message says why.
         internal static bool str2cal(string text, ref string message)
         {
-            return global::w.e.a(text, ref message);
+            return global::w.EtcFunction.a(text, ref message);
         }
     }
 }

@@ -2208,7 +2208,7 @@ namespace EvviZo
         /// </summary>
         private decimal AdjustByProductType(decimal value)
         {
-            switch (global::w.e.xet())
+            switch (global::w.EtcFunction.xet())
             {
                 case global::w.ac.ProductType.Light:
                 case global::w.ac.ProductType.Standard:
@@ -2593,19 +2593,19 @@ namespace EvviZo
             }
             else if ((length > fourthPos))
             {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, secondPos)) + "..." + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, fourthPos));
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, firstPos)) + "..." + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, thirdPos)) + "..." + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, secondPos)) + "..." + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, fourthPos));
             }
             else if ((length <= thirdPos))
             {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "…";
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, firstPos)) + "…";
             }
             else if ((length <= secondPos))
             {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "。";
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, firstPos)) + "…" + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, thirdPos)) + "。";
             }
             else if ((length <= fourthPos))
             {
-                result = Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, firstPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, thirdPos)) + "…" + Conversions.ToString(global::w.e.GetStrPosFromByteAry(bytes, secondPos)) + "。";
+                result = Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, firstPos)) + "…" + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, thirdPos)) + "…" + Conversions.ToString(global::w.EtcFunction.GetStrPosFromByteAry(bytes, secondPos)) + "。";
             }
             return result;
         }
@@ -3027,9 +3027,9 @@ namespace EvviZo
             var textBox = c1FlexGrid.Editor as TextBox;
             if ((textBox != null))
             {
-                if (global::w.e.GetByteSizeFromString(textBox.Text) > 60)
+                if (global::w.EtcFunction.GetByteSizeFromString(textBox.Text) > 60)
                 {
-                    textBox.Text = global::w.e.GetLeftBString(textBox.Text, 60);
+                    textBox.Text = global::w.EtcFunction.GetLeftBString(textBox.Text, 60);
                 }
             }
         }
@@ -3344,7 +3344,7 @@ namespace EvviZo
                     }
                     result = false;
                 }
-                else if (!global::w.e.LockSpec(this._specId))
+                else if (!global::w.EtcFunction.LockSpec(this._specId))
                 {
                     this.ShowSpecLockMessage(this._specId);
                     result = false;
@@ -3447,7 +3447,7 @@ namespace EvviZo
                 try
                 {
                     string clinicCode = Conversions.ToString(this._specRow["clinic_code"]);
-                    if (!global::w.e.a(clinicCode, specId))
+                    if (!global::w.EtcFunction.a(clinicCode, specId))
                     {
                         permitted = false;
                     }

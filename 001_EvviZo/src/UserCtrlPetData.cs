@@ -151,7 +151,7 @@ namespace EvviZo
             pbxStartGK.Padding = new System.Windows.Forms.Padding(1, 1, 0, 0);
             // Images are drawn at 0.85 opacity while idle. MouseEnter switches to full opacity and
             // MouseLeave switches back.
-            pbxStartGK.Image = global::w.e.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_word, 0.85f);
+            pbxStartGK.Image = global::w.EtcFunction.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_word, 0.85f);
             // The buttons start disabled with an empty Tag. Clicking does nothing useful until a
             // path is placed in Tag.
             pbxStartGK.Enabled = false;
@@ -168,7 +168,7 @@ namespace EvviZo
             pbxStartXL.Size = new System.Drawing.Size(20, 20);
             pbxStartXL.Location = new System.Drawing.Point(71, 409);
             pbxStartXL.Padding = new System.Windows.Forms.Padding(1, 1, 0, 0);
-            pbxStartXL.Image = global::w.e.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_excel, 0.85f);
+            pbxStartXL.Image = global::w.EtcFunction.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_excel, 0.85f);
             pbxStartXL.Enabled = false;
             pbxStartXL.Tag = "";
             pbxStartXL.Paint += new System.Windows.Forms.PaintEventHandler(pbxStartXL_Paint);
@@ -624,7 +624,7 @@ namespace EvviZo
                 // A non-empty name is shortened to fit the label's width. An empty or null name is
                 // replaced with a fixed placeholder.
                 if (string.Compare(youthName, "") != 0)
-                    youthName = global::w.e.GetAjustLengthString(youthName, lblPetName);
+                    youthName = global::w.EtcFunction.GetAjustLengthString(youthName, lblPetName);
                 else
                     youthName = (string)g.kk.ykt();
                 d.Graphics.DrawString(youthName, lblPetName.Font, System.Drawing.Brushes.Black, new System.Drawing.Point(98, 38));
@@ -958,7 +958,7 @@ namespace EvviZo
                 // Same fitting rule as the normal layout. Here the label has the larger font and
                 // width that F sets.
                 if (string.Compare(youthName, "") != 0)
-                    youthName = global::w.e.GetAjustLengthString(youthName, lblPetName);
+                    youthName = global::w.EtcFunction.GetAjustLengthString(youthName, lblPetName);
                 else
                     youthName = (string)g.kk.ykt();
                 d.Graphics.DrawString(youthName, lblPetName.Font, System.Drawing.Brushes.Black, new System.Drawing.Point(tab1X, tab2Y + 20));
@@ -1453,7 +1453,7 @@ namespace EvviZo
                     // disposed here before being replaced. The swap happens only while the button
                     // is enabled.
                     pic.Image.Dispose();
-                    pic.Image = global::w.e.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_word, 1.0f);
+                    pic.Image = global::w.EtcFunction.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_word, 1.0f);
                 }
             }
             catch (System.Exception ex)
@@ -1477,7 +1477,7 @@ namespace EvviZo
                 if (pic.Image != null && pic.Enabled)
                 {
                     pic.Image.Dispose();
-                    pic.Image = global::w.e.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_word, 0.85f);
+                    pic.Image = global::w.EtcFunction.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_word, 0.85f);
                 }
             }
             catch (System.Exception ex)
@@ -1501,7 +1501,7 @@ namespace EvviZo
                 if (pic.Image != null && pic.Enabled)
                 {
                     pic.Image.Dispose();
-                    pic.Image = global::w.e.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_excel, 1.0f);
+                    pic.Image = global::w.EtcFunction.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_excel, 1.0f);
                 }
             }
             catch (System.Exception ex)
@@ -1525,7 +1525,7 @@ namespace EvviZo
                 if (pic.Image != null && pic.Enabled)
                 {
                     pic.Image.Dispose();
-                    pic.Image = global::w.e.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_excel, 0.85f);
+                    pic.Image = global::w.EtcFunction.GetImageOpacityChanged(EvviZo.My.Resources.Resources.icon_excel, 0.85f);
                 }
             }
             catch (System.Exception ex)

@@ -3,25 +3,25 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// はがき印刷 (DialogPrintSettingPostCard) の処理ログ・印刷設定の保存・プリンタ設定の読み出し。w.e の同じ処理に渡す。
+	/// はがき印刷 (DialogPrintSettingPostCard) の処理ログ・印刷設定の保存・プリンタ設定の読み出し。w.EtcFunction の同じ処理に渡す。
 	/// </summary>
 	internal static class clsProcessCommon
 	{
 		// 処理の経過をログに残す
 		internal static void subSaveProcessIndication(string text)
 		{
-			global::w.e.WriteLog(text);
+			global::w.EtcFunction.WriteLog(text);
 		}
 
 		internal static void subSaveRegistry(string key, string name, string value)
 		{
-			global::w.e.xhc(key, name, value);
+			global::w.EtcFunction.xhc(key, name, value);
 		}
 
 		// 保存済みのプリンタ設定 (DEVMODE)。無ければ IntPtr.Zero
 		internal static IntPtr getLocalHDevmode(string printerName, string name)
 		{
-			return global::w.e.xgt(printerName, name);
+			return global::w.EtcFunction.xgt(printerName, name);
 		}
 	}
 }

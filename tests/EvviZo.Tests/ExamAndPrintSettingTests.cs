@@ -126,7 +126,7 @@ namespace EvviZo.Tests.Jobs
 				print = Record.Exception(() => dialog.btn_print.PerformClick());
 			}, out List<Form> seen);
 
-			string[] years = global::w.e.GetAgeAndMonth(new DateTime(2020, 4, 10));
+			string[] years = global::w.EtcFunction.GetAgeAndMonth(new DateTime(2020, 4, 10));
 			Assert.Equal(years[0] + years[1], age);
 			Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			Assert.IsType<TypeInitializationException>(preview);

@@ -1,6 +1,6 @@
 // Generated holder names of the hidden-string table g.kk (see g/kk.cs).
 global using ResourceStrings = g.kk;
-global using FileUtility = w.e;
+global using FileUtility = w.EtcFunction;
 global using GlobalState = g;
 global using AppStrings = g.kk;
 global using modMain = w.ac;

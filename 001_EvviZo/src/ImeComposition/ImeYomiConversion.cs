@@ -82,7 +82,7 @@ namespace EvviZo.ImeComposition {
 			if (limit != -1) {
 				// The limit is in bytes of the target text; once that is reached, no more reading
 				// is appended. A limit of -1 means there is none.
-				if (global::w.e.GetByteSizeFromString(targetControl.Text) >= limit) {
+				if (global::w.EtcFunction.GetByteSizeFromString(targetControl.Text) >= limit) {
 					return;
 				}
 			}

@@ -24,7 +24,7 @@ using System.Management;
 
 namespace w
 {
-	 internal partial class e
+	 internal partial class EtcFunction
 	{
         /// <summary>
         /// レコード情報保存ファイル作成処理

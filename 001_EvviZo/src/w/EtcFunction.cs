@@ -18,7 +18,7 @@ using System.Threading;
 using System.Drawing;
 using System.Drawing.Imaging;
 using EvviZo.My;
-using Impl = w.e.ә;
+using Impl = w.EtcFunction.ә;
 
 namespace w
 {
@@ -26,7 +26,7 @@ namespace w
 	/// <summary>
 	/// 細々とした関数の定義
 	/// </summary>
-	internal partial class e
+	internal partial class EtcFunction
 	{
 		[DllImport("user32", EntryPoint = "RegisterHotKey", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
 		static internal extern int RegisterHotKey(IntPtr hWnd, int id, int fsModifiers, int vk);

@@ -17,7 +17,7 @@ using w;
 
 namespace w
 {
-	internal partial class e
+	internal partial class EtcFunction
 	{
 		internal partial class ә
 		{
@@ -262,13 +262,13 @@ namespace w
 			{
 				// A new empty table is assigned before the fill. A failed query therefore leaves
 				// rnz empty but not null, and IsSysFlagZero will not reload it.
-				e.rnz = new DataTable();
+				EtcFunction.rnz = new DataTable();
 				try
 				{
 					SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)kk.ypv(), ac.w9, (string)kk.yqa()), ac.Q);
 					try
 					{
-						adapter.Fill(e.rnz);
+						adapter.Fill(EtcFunction.rnz);
 					}
 					finally
 					{
@@ -295,14 +295,14 @@ namespace w
 			internal static bool IsSysFlagZero()
 			{
 				// Loads only on first use. A null check cannot detect a table that loaded empty.
-				if (e.rnz == null)
+				if (EtcFunction.rnz == null)
 				{
 					LoadSysTable();
 				}
 				bool isZero = true;
 				try
 				{
-					isZero = (Conversions.ToInteger(e.rnz.Rows[0][(string)kk.abkp()]) == 0);
+					isZero = (Conversions.ToInteger(EtcFunction.rnz.Rows[0][(string)kk.abkp()]) == 0);
 				}
 				catch (Exception ex)
 				{

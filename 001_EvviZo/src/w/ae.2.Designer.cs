@@ -241,7 +241,7 @@ namespace w {
         {
             try
             {
-                if (!global::w.e.IsExistPdf())
+                if (!global::w.EtcFunction.IsExistPdf())
                 {
                     MessageBox.Show((string)global::g.kk.ahti());
                     return;

@@ -239,7 +239,7 @@ namespace w
 						}
 					case "手配備考":
 						{
-							switch (global::w.e.xet()) {
+							switch (global::w.EtcFunction.xet()) {
 								case ac.ProductType.Light:
 								case ac.ProductType.Standard:
 									e.Style = flex.Styles[hyf];
@@ -283,8 +283,8 @@ namespace w
 			if (txBox != null){
 				// The editor text is counted in bytes, not characters, and anything past 60 bytes
 				// is cut off.
-				if (global::w.e.GetByteSizeFromString(txBox.Text) > 60) {
-					txBox.Text = global::w.e.GetLeftBString(txBox.Text, 60);
+				if (global::w.EtcFunction.GetByteSizeFromString(txBox.Text) > 60) {
+					txBox.Text = global::w.EtcFunction.GetLeftBString(txBox.Text, 60);
 				}
 			}
 		}
@@ -516,7 +516,7 @@ namespace w
 		{
 			// The argument passes through unchanged for every product type except Light and
 			// Standard.
-			switch (global::w.e.xet()) {
+			switch (global::w.EtcFunction.xet()) {
 				case ac.ProductType.Light:
 				case ac.ProductType.Standard:
 					arg1 = 0m;

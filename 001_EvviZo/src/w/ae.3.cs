@@ -71,7 +71,7 @@ namespace w
         {
             TextBox textBox = (TextBox)sender;
             string errorMessage = "";
-            if (global::w.e.a(textBox.Text, ref errorMessage))
+            if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
             {
                 textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                 hyn = "";
@@ -168,7 +168,7 @@ namespace w
             string errorMessage = "";
             if (Operators.CompareString(textBox.Text, "", false) != 0)
             {
-                if (global::w.e.a(textBox.Text, ref errorMessage))
+                if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
                 {
                     textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                 }
@@ -234,7 +234,7 @@ namespace w
             string errorMessage = "";
             if (Operators.CompareString(textBox.Text, "", false) != 0)
             {
-                if (global::w.e.a(textBox.Text, ref errorMessage))
+                if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
                 {
                     textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                 }
@@ -483,11 +483,11 @@ namespace w
 
                     if (hwk && !skipCheck)
                     {
-                        recordKey = global::w.e.a(command, recordId);
-                        slipKey = global::w.e.a(command, slipId);
+                        recordKey = global::w.EtcFunction.a(command, recordId);
+                        slipKey = global::w.EtcFunction.a(command, slipId);
                         parts = new string[] { recordKey, slipKey };
                         keys = new List<string>(parts);
-                        if (!global::w.e.rqu(keys))
+                        if (!global::w.EtcFunction.rqu(keys))
                         {
                             return false;
                         }

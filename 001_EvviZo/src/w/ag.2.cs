@@ -448,7 +448,7 @@ namespace w
         {
             bool ret = false;
             // The edition check comes first, so the Light edition never touches the database.
-            if (global::w.e.xet() == ac.ProductType.Light)
+            if (global::w.EtcFunction.xet() == ac.ProductType.Light)
                 return false; //LIGHT edition cannot use cash drawer
 
             using (SqlConnection conn = new SqlConnection(ac.tsd))
@@ -497,7 +497,7 @@ namespace w
             if (portName == "")
                 portName = Common.PORT_NONE;
 
-            if (global::w.e.IsServerPC() == true) //Server PC Setting
+            if (global::w.EtcFunction.IsServerPC() == true) //Server PC Setting
             {
                 ret = portName;
             }
@@ -536,7 +536,7 @@ namespace w
         {
             bool ret = false;
 
-            if (global::w.e.IsServerPC() == true)
+            if (global::w.EtcFunction.IsServerPC() == true)
             {
                 // The registry group is initialised only on the server PC, and only when its flag
                 // value is missing or empty. A value of null means the key does not exist yet.
@@ -554,7 +554,7 @@ namespace w
             if (xkf() == true)
                 ret = false;
             else
-                ret = global::w.e.GetRegValue(rsk, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()) == (string)global::g.kk.zaf() ? true : false;
+                ret = global::w.EtcFunction.GetRegValue(rsk, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()) == (string)global::g.kk.zaf() ? true : false;
             return ret;
         }
         #endregion for 仓 end
@@ -569,7 +569,7 @@ namespace w
             int ret = 1;
             // The default is passed as text and converted. A non-numeric registry value makes
             // Convert.ToInt32 throw, and this method does not catch it.
-            ret = Convert.ToInt32(global::w.e.GetRegValue((string)global::g.kk.aacc(), ac.REG_NAME_HANDY_START_PAGE, (string)global::g.kk.zaf())); 
+            ret = Convert.ToInt32(global::w.EtcFunction.GetRegValue((string)global::g.kk.aacc(), ac.REG_NAME_HANDY_START_PAGE, (string)global::g.kk.zaf())); 
 
             return ret;
         }
@@ -583,7 +583,7 @@ namespace w
         internal static string GetCommonKeyPassword()
         {
             string ret = "";
-            ret = global::w.e.GetRegValue((string)global::g.kk.aacc(), ac.REG_NAME_HANDY_START_PASS, "");
+            ret = global::w.EtcFunction.GetRegValue((string)global::g.kk.aacc(), ac.REG_NAME_HANDY_START_PASS, "");
 
             return ret;
         }
@@ -614,13 +614,13 @@ namespace w
 
                     DataRow dr = dt.Rows[0];
 
-                    global::w.e.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PAGE, Convert.ToString(dr[ac.PD_GRIDPG]));
+                    global::w.EtcFunction.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PAGE, Convert.ToString(dr[ac.PD_GRIDPG]));
                     // The start password is copied from the cash drawer port registry value, not
                     // from the database row.
-                    global::w.e.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PASS, global::w.e.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_CASHDRAWER, ""));
+                    global::w.EtcFunction.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PASS, global::w.EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_CASHDRAWER, ""));
                     // The flag is stored as one of two registry strings. It is the same pair that
                     // CheckEnableStartCommonkey compares against.
-                    global::w.e.SetRegValue(rsk, (string)global::g.kk.aaau(), Convert.ToBoolean(dr[ac.PD_GRIDPG_PWD]) == false ? (string)global::g.kk.ylh() : (string)global::g.kk.zaf());
+                    global::w.EtcFunction.SetRegValue(rsk, (string)global::g.kk.aaau(), Convert.ToBoolean(dr[ac.PD_GRIDPG_PWD]) == false ? (string)global::g.kk.ylh() : (string)global::g.kk.zaf());
                 }
             }
             catch (Exception ex)

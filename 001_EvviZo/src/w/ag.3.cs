@@ -85,7 +85,7 @@ namespace w
             string setting = t((string)global::g.kk.aabp());
             if (setting.StartsWith((string)global::g.kk.aabn()))
             {
-                if (global::w.e.IsServerPC())
+                if (global::w.EtcFunction.IsServerPC())
                 {
                     string location = System.Reflection.Assembly.GetExecutingAssembly().Location;
                     // Directory.GetParent is applied twice to the assembly location: the first
@@ -99,7 +99,7 @@ namespace w
                 {
                     // An empty registry value turns the placeholder into an empty string, leaving
                     // only the rest of the setting as a relative path.
-                    string registryFolder = global::w.e.GetRegValue((string)global::g.kk.zac(), (string)global::g.kk.aabo(), "");
+                    string registryFolder = global::w.EtcFunction.GetRegValue((string)global::g.kk.zac(), (string)global::g.kk.aabo(), "");
                     path = setting.Replace((string)global::g.kk.aabn(), registryFolder);
                 }
             }
@@ -128,7 +128,7 @@ namespace w
             string setting = t((string)global::g.kk.aabm());
             if (setting.StartsWith((string)global::g.kk.aabn()))
             {
-                if (global::w.e.IsServerPC())
+                if (global::w.EtcFunction.IsServerPC())
                 {
                     string location = System.Reflection.Assembly.GetExecutingAssembly().Location;
                     string baseFolder = Conversions.ToString(checked(System.IO.Directory.GetParent(System.IO.Directory.GetParent(location).ToString()).ToString() + (string)global::g.kk.xpx()));
@@ -136,7 +136,7 @@ namespace w
                 }
                 else
                 {
-                    string registryFolder = global::w.e.GetRegValue((string)global::g.kk.zac(), (string)global::g.kk.aabo(), "");
+                    string registryFolder = global::w.EtcFunction.GetRegValue((string)global::g.kk.zac(), (string)global::g.kk.aabo(), "");
                     path = setting.Replace((string)global::g.kk.aabn(), registryFolder);
                 }
             }
@@ -243,7 +243,7 @@ namespace w
         internal static bool xjw()
         {
             bool result;
-            if (global::w.e.IsServerPC() == false)
+            if (global::w.EtcFunction.IsServerPC() == false)
             {
                 result = false;
             }
@@ -670,7 +670,7 @@ namespace w
         internal static bool xkf()
         {
             bool enabled = false;
-            switch (global::w.e.xet())
+            switch (global::w.EtcFunction.xet())
             {
                 case ac.ProductType.Light:
                 case ac.ProductType.Standard:
@@ -679,7 +679,7 @@ namespace w
                 case ac.ProductType.Network:
                 case ac.ProductType.Professional:
                 case ac.ProductType.Enterprise:
-                    enabled = Operators.CompareString(global::w.e.GetRegValue(ag.rsq, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()), (string)global::g.kk.zaf(), false) == 0;
+                    enabled = Operators.CompareString(global::w.EtcFunction.GetRegValue(ag.rsq, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()), (string)global::g.kk.zaf(), false) == 0;
                     break;
             }
             bool result = enabled;
@@ -706,7 +706,7 @@ namespace w
         {
             get
             {
-                string value = global::w.e.GetRegValue(ag.rsq, (string)global::g.kk.aaan(), "");
+                string value = global::w.EtcFunction.GetRegValue(ag.rsq, (string)global::g.kk.aaan(), "");
                 return value;
             }
         }
@@ -863,7 +863,7 @@ namespace w
         internal static bool xkj()
         {
             bool enabled = false;
-            switch (global::w.e.xet())
+            switch (global::w.EtcFunction.xet())
             {
                 case ac.ProductType.Light:
                 case ac.ProductType.Standard:
@@ -978,7 +978,7 @@ namespace w
             bool enabled = false;
             try
             {
-                switch (global::w.e.xet())
+                switch (global::w.EtcFunction.xet())
                 {
                     case ac.ProductType.Light:
                     case ac.ProductType.Standard:
@@ -995,9 +995,9 @@ namespace w
                             // An empty ag.rsu makes Rows[0] throw; the catch then leaves enabled
                             // as false.
                             enabled = Conversions.ToBoolean(ag.rsu.Rows[0][(string)global::g.kk.aaae()]);
-                            if (enabled == true && global::w.e.IsServerPC() == false)
+                            if (enabled == true && global::w.EtcFunction.IsServerPC() == false)
                             {
-                                string registryValue = global::w.e.GetRegValue((string)global::g.kk.aaaf(), (string)global::g.kk.aaag(), (string)global::g.kk.zaf());
+                                string registryValue = global::w.EtcFunction.GetRegValue((string)global::g.kk.aaaf(), (string)global::g.kk.aaag(), (string)global::g.kk.zaf());
                                 enabled = !(Operators.CompareString(registryValue, (string)global::g.kk.ylh(), false) == 0);
                             }
                         }

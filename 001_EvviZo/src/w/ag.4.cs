@@ -161,14 +161,14 @@ namespace w
             {
                 string functionReturnValue = "";
 
-                functionReturnValue = System.Convert.ToString(global::w.e.GetRegValue((string)global::g.kk.zac(), "DEVICE2PATH", ""));
+                functionReturnValue = System.Convert.ToString(global::w.EtcFunction.GetRegValue((string)global::g.kk.zac(), "DEVICE2PATH", ""));
 
                 if (functionReturnValue == "")
                 {
                     // The default is written back to the registry on first use, so later calls
                     // read the stored value.
                     functionReturnValue = System.IO.Path.GetPathRoot(System.Reflection.Assembly.GetExecutingAssembly().Location) + "MovAvi";
-                    global::w.e.SetRegValue((string)global::g.kk.zac(), "DEVICE2PATH", functionReturnValue);
+                    global::w.EtcFunction.SetRegValue((string)global::g.kk.zac(), "DEVICE2PATH", functionReturnValue);
                 }
 
                 return functionReturnValue;

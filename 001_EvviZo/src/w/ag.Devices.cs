@@ -65,7 +65,7 @@ namespace w
         // keeps beside the cash drawer's, the line settings the master program's card test uses.
         internal static void xju()
         {
-            string port = e.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_REWRITE, "");
+            string port = EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_REWRITE, "");
             port = port.ToUpper().Replace("COM", "");
             v.ComParaRW.Port = Versioned.IsNumeric(port) ? Conversions.ToInteger(port) : 0;
             v.ComParaRW.Baudrate = 38400;
@@ -80,7 +80,7 @@ namespace w
         // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.
         internal static int DeviceMode()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
         }
 
         internal static int PrimaryDeviceMode()
@@ -90,13 +90,13 @@ namespace w
 
         internal static int SecondaryDeviceMode()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
         }
 
         // Days of calling history the main window lists.
         internal static int HistoryDays()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
         }
     }
 }

@@ -9,7 +9,7 @@ using System.Windows.Forms;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         internal partial class WindowsLoginUsernameGet
         {

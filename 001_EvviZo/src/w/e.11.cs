@@ -11,8 +11,8 @@ using g;
 
 namespace w
 {
-	// The rest of w.e: members the other pieces and their callers use.
-	static partial class e
+	// The rest of w.EtcFunction: members the other pieces and their callers use.
+	static partial class EtcFunction
 	{
 		// Run log files and helper programs (hidden names).
 		private static string rqe = Conversions.ToString(kk.bzic());

@@ -11,7 +11,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-	static partial class e
+	static partial class EtcFunction
 	{
 		// Control that takes the focus after a date was picked (see ShowCalender).
 		private static Control rnx;

@@ -11,7 +11,7 @@ using Microsoft.VisualBasic;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         /// <summary>
         /// Maps a stored code to 1 to 4 unchanged; 0, DBNull, non-numeric text and any other number

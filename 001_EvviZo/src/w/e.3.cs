@@ -12,7 +12,7 @@ using g;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         /// <summary>
         /// Exports one sale and its detail lines to a delimited file named after the slip number.

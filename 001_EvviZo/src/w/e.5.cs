@@ -16,7 +16,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         /// <summary>
         /// Picks a caption by index 1–4 and by e.rpy 0–2. Any other combination, including index 2
@@ -28,7 +28,7 @@ namespace w
             switch (index)
             {
                 case 1:
-                    switch (e.rpy)
+                    switch (EtcFunction.rpy)
                     {
                         case 0:
                             caption = (string)kk.ylh();
@@ -42,7 +42,7 @@ namespace w
                     }
                     break;
                 case 2:
-                    switch (e.rpy)
+                    switch (EtcFunction.rpy)
                     {
                         case 0:
                             caption = (string)kk.zaf();
@@ -55,7 +55,7 @@ namespace w
                     }
                     break;
                 case 3:
-                    switch (e.rpy)
+                    switch (EtcFunction.rpy)
                     {
                         case 0:
                             caption = (string)kk.zag();
@@ -69,7 +69,7 @@ namespace w
                     }
                     break;
                 case 4:
-                    switch (e.rpy)
+                    switch (EtcFunction.rpy)
                     {
                         case 0:
                             caption = (string)kk.yzq();

@@ -15,7 +15,7 @@ using g;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         /// <summary>
         /// Builds one batch of delete statements for every id in the list; an empty list yields an

@@ -14,7 +14,7 @@ namespace w
     using System.Text;
     using System.Windows.Forms;
 
-    internal partial class e
+    internal partial class EtcFunction
     {
         /// <summary>
         /// Gathers the .log files from the directory given by ag.g(1). Each row not yet in the

@@ -13,7 +13,7 @@ using g;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         /// <summary>
         /// テキストファイルにログ出力
@@ -455,7 +455,7 @@ namespace w
                         ia.SetColorMatrix(matrix);
 
                         // コントロール表示座標
-                        Point p = e.a(f);
+                        Point p = EtcFunction.a(f);
 
                         // 貼り付け元イメージ矩形
                         Rectangle src = new Rectangle(p.X, p.Y, f.Width, f.Height);

@@ -13,7 +13,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    internal partial class e
+    internal partial class EtcFunction
     {
         internal partial class ә
         {
@@ -233,7 +233,7 @@ namespace w
                         f2.ShowDialog(global::a.ab.Forms.MDIParentStart);
                         if (f2.itw)
                         {
-                            e.a(id);
+                            EtcFunction.a(id);
                             ShowNotice((string)global::g.kk.abok(), global::a.ab.Forms.MDIParentStart);
                         }
                     }

@@ -4,9 +4,9 @@ using System.Windows.Forms;
 namespace w
 {
 	// Helpers of input fields and other controls: the handlers the e-karte's dialogs (DialogKensaAddEdit) wire
-	// through w.e (the same as EvviZo.FunctionLibrary), the caret and the mouse pointer, and a text measured on a
+	// through w.EtcFunction (the same as EvviZo.FunctionLibrary), the caret and the mouse pointer, and a text measured on a
 	// control.
-	static partial class e
+	static partial class EtcFunction
 	{
 		internal static void ChangeControlBackColor_Enter(object sender, EventArgs e)
 		{

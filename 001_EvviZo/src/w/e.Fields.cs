@@ -3,8 +3,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-	// The state w.e's pieces keep, and the native calls they make.
-	static partial class e
+	// The state w.EtcFunction's pieces keep, and the native calls they make.
+	static partial class EtcFunction
 	{
 		// The measurement-log import and the test log of e.7.cs: fields per imported row, the last
 		// worker and model written, the warning file (without ".txt") and the error log.

@@ -10,7 +10,7 @@ namespace w
 {
 	// Files and other programs: the files that hand a customer and pet to the FCR, Regius and CR links, tables saved
 	// as CSV or workbook, the print trace, and other programs started.
-	static partial class e
+	static partial class EtcFunction
 	{
 		// FCR and Regius links: the customer and pet go out in the files ә.WriteFcrFile and
 		// ә.WriteRegiusFile write (patient = karte no, family name = owner, first name = pet).

@@ -3,9 +3,9 @@ using System.Collections.Generic;
 
 namespace w
 {
-	// Members the screens and the other pieces call whose work no piece of w.e holds: each throws
+	// Members the screens and the other pieces call whose work no piece of w.EtcFunction holds: each throws
 	// NotSupportedException with its name. The comments name the callers.
-	static partial class e
+	static partial class EtcFunction
 	{
 		// The customer and card screens: delete/move records of monitored pets; nothing to write when no pet is
 		// monitored.
@@ -90,37 +90,37 @@ namespace w
 		// The e-karte screen (FormConsultHistory; see FormConsultHistory.Missing.cs).
 		internal static void M()
 		{
-			throw new System.NotSupportedException("w.e.M");
+			throw new System.NotSupportedException("w.EtcFunction.M");
 		}
 
 		internal static void x()
 		{
-			throw new System.NotSupportedException("w.e.x()");
+			throw new System.NotSupportedException("w.EtcFunction.x()");
 		}
 
 		internal static bool a(int ident, string pet_id, string org_cid)
 		{
-			throw new System.NotSupportedException("w.e.a(int, string, string)");
+			throw new System.NotSupportedException("w.EtcFunction.a(int, string, string)");
 		}
 
 		internal static bool a(int ident, string pet_id, string org_cid, ref string facility)
 		{
-			throw new System.NotSupportedException("w.e.a(int, string, string, ref string)");
+			throw new System.NotSupportedException("w.EtcFunction.a(int, string, string, ref string)");
 		}
 
 		internal static bool a(string address, int consult_id)
 		{
-			throw new System.NotSupportedException("w.e.a(string, int)");
+			throw new System.NotSupportedException("w.EtcFunction.a(string, int)");
 		}
 
 		internal static void a(int record_id, string record_key, int spec_id, string kind, string item, string action, string before_text, string after_text, decimal amount)
 		{
-			throw new System.NotSupportedException("w.e.a(int, string, int, ...)");
+			throw new System.NotSupportedException("w.EtcFunction.a(int, string, int, ...)");
 		}
 
 		internal static bool w(int ident, string pet_id, string org_cid)
 		{
-			throw new System.NotSupportedException("w.e.w(int, string, string)");
+			throw new System.NotSupportedException("w.EtcFunction.w(int, string, string)");
 		}
 
 		// A text box that loses the focus hides its caret (as modCaret.DestroyCaret does for the medical memo);
@@ -136,92 +136,92 @@ namespace w
 
 		internal static void xgd(int ident, string pet_id, string org_cid)
 		{
-			throw new System.NotSupportedException("w.e.xgd");
+			throw new System.NotSupportedException("w.EtcFunction.xgd");
 		}
 
 		internal static void xih(string text)
 		{
-			throw new System.NotSupportedException("w.e.xih");
+			throw new System.NotSupportedException("w.EtcFunction.xih");
 		}
 
 		// The accounting screen (FormAccount), the karte billing (DialogEkarteAccont) and the sales entry (w.ae).
 		// FormAccount.4.cs:1185 (LoadMasterData)
 		internal static void c()
 		{
-			throw new NotSupportedException("w.e.c");
+			throw new NotSupportedException("w.EtcFunction.c");
 		}
 
 		// FormAccount.7.Designer.cs:315 (a value sent on)
 		internal static void xhr(string value)
 		{
-			throw new NotSupportedException("w.e.xhr");
+			throw new NotSupportedException("w.EtcFunction.xhr");
 		}
 
 		// FormAccount.7.cs:718 (the customer display text)
 		internal static void xgp(string view)
 		{
-			throw new NotSupportedException("w.e.xgp");
+			throw new NotSupportedException("w.EtcFunction.xgp");
 		}
 
 		// FormAccount.7.cs:719 (after xgp)
 		internal static void Q()
 		{
-			throw new NotSupportedException("w.e.Q");
+			throw new NotSupportedException("w.EtcFunction.Q");
 		}
 
 		// FormAccount.8.Designer.cs:693 (CheckSetting)
 		internal static bool xio(int number, string value)
 		{
-			throw new NotSupportedException("w.e.xio");
+			throw new NotSupportedException("w.EtcFunction.xio");
 		}
 
 		// FormAccount.6.cs:535-561, DialogEkarteAccont.cs:2308-2314 (the text of a byte array up to a break position)
 		internal static object GetStrPosFromByteAry(byte[] bytes, int position)
 		{
-			throw new NotSupportedException("w.e.GetStrPosFromByteAry");
+			throw new NotSupportedException("w.EtcFunction.GetStrPosFromByteAry");
 		}
 
 		// w/ae.3.cs:486-487 (the key of a record written by the command)
 		internal static string a(System.Data.SqlClient.SqlCommand command, int id)
 		{
-			throw new NotSupportedException("w.e.a(SqlCommand, int)");
+			throw new NotSupportedException("w.EtcFunction.a(SqlCommand, int)");
 		}
 
 		// w/ae.3.cs:490 (are the keys still free)
 		internal static bool rqu(System.Collections.Generic.List<string> keys)
 		{
-			throw new NotSupportedException("w.e.rqu(List<string>)");
+			throw new NotSupportedException("w.EtcFunction.rqu(List<string>)");
 		}
 
-		// FormSpreadsheet.3.cs:40 (which names w.e GradButton): the gradient buttons back to their normal colours.
+		// FormSpreadsheet.3.cs:40 (which names w.EtcFunction GradButton): the gradient buttons back to their normal colours.
 		internal static void btnResetColor()
 		{
-			throw new NotSupportedException("w.e.btnResetColor");
+			throw new NotSupportedException("w.EtcFunction.btnResetColor");
 		}
 
 		// The insurance record export (E.4.cs).
 		// E.4.cs:310 ... (the separator written before every field but the first)
 		private static string rpm
 		{
-			get { throw new NotSupportedException("w.e.rpm"); }
+			get { throw new NotSupportedException("w.EtcFunction.rpm"); }
 		}
 
 		// E.4.cs:306 ... (the text of one field as written to the record)
 		private static string z(string value)
 		{
-			throw new NotSupportedException("w.e.z(string)");
+			throw new NotSupportedException("w.EtcFunction.z(string)");
 		}
 
 		// E.4.cs:554 (the weight as written when rpz is on)
 		private static string r(string weight)
 		{
-			throw new NotSupportedException("w.e.r(string)");
+			throw new NotSupportedException("w.EtcFunction.r(string)");
 		}
 
 		// E.4.cs:550 (the text of the sex code)
 		private static string xgc(int sex)
 		{
-			throw new NotSupportedException("w.e.xgc");
+			throw new NotSupportedException("w.EtcFunction.xgc");
 		}
 	}
 }

@@ -5,7 +5,7 @@ namespace w
 {
 	// Records of the clinic database: whether a customer number is taken, the INSERTs of a new customer and pet, and
 	// the locks of the specs.
-	static partial class e
+	static partial class EtcFunction
 	{
 		// Whether a customer with this customer number is in the customer table.
 		internal static bool ExistsCustNo(string cust_no)

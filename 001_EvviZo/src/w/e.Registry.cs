@@ -4,7 +4,7 @@ namespace w
 {
 	// The registry: a print setting stored under its key, and the file associations of HKEY_CLASSES_ROOT (a PDF
 	// program, keys, ProgIDs and shell commands).
-	static partial class e
+	static partial class EtcFunction
 	{
 		// The name the urine/stool certificate dialog uses for storing a print setting under its key.
 		internal static void SetRegistry(string key, string name, string value)

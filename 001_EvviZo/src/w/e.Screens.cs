@@ -5,9 +5,9 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-	// What the screens do through w.e as they open, change mode and close: notices, the selected customer and
+	// What the screens do through w.EtcFunction as they open, change mode and close: notices, the selected customer and
 	// karte, the sub displays, and Home's PC information and debug input (FormHome calls e as PublicFunction).
-	static partial class e
+	static partial class EtcFunction
 	{
 		// F10 on Home: this PC's name and addresses and the program version.
 		internal static void ShowPCInfo()

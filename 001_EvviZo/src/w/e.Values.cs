@@ -6,7 +6,7 @@ namespace w
 {
 	// Checks and formats of values: karte numbers, typed dates and months, dates and names as the export files write
 	// them, tax amounts, device return codes and the items of the web connector's result text.
-	static partial class e
+	static partial class EtcFunction
 	{
 		// A karte number: digits, with the hyphen between customer and pet number.
 		internal static bool IsValidKarteNo(string karte_no)
@@ -77,7 +77,7 @@ namespace w
 			return last_name + (string)global::g.kk.xtr() + first_name;
 		}
 
-		// DialogEstimate.cs:2966 (which names w.e CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
+		// DialogEstimate.cs:2966 (which names w.EtcFunction CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
 		internal static decimal fnk_hasu_edit(decimal tax)
 		{
 			return EvviZo.FormAccount.woo(tax);

@@ -6,7 +6,7 @@ using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
 namespace w
 {
-	static partial class e
+	static partial class EtcFunction
 	{
 
 		/// <summary>
@@ -462,10 +462,10 @@ namespace w
 		/// </summary>
 		static internal IntPtr xgt(string name, string layout)
 		{
-			string path = e.c(name, layout);
+			string path = EtcFunction.c(name, layout);
 			if (!File.Exists(path))
 			{
-				path = e.g(name, layout);
+				path = EtcFunction.g(name, layout);
 			}
 
 			IntPtr buffer = global::System.IntPtr.Zero;

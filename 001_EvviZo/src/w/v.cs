@@ -449,7 +449,7 @@ namespace w
                 intRetCode = CRWLReadData2(ref bytResponse[1], 0x30, 0x31, 0x30, ref bytData[1]);
                 if (intRetCode != 0)
                 {
-                    MessageBox.Show(Conversions.ToString(e.xfx(intRetCode)),
+                    MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRetCode)),
                                     (string)(g.kk.zzb()),
                                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                 }
@@ -481,7 +481,7 @@ namespace w
                             intRetCode = CRWLCancel(ref bytResponse[1]);
                             if (intRetCode != 0)
                             {
-                                MessageBox.Show(Conversions.ToString(e.xfx(intRetCode)),
+                                MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRetCode)),
                                                 (string)(g.kk.zzb()),
                                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                             }
@@ -511,7 +511,7 @@ namespace w
                             intRetCode = CRWLEnq(ref bytResponse[1], ref bytData[1]);
                             if (intRetCode != 0)
                             {
-                                MessageBox.Show(Conversions.ToString(e.xfx(intRetCode)),
+                                MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRetCode)),
                                                 (string)(g.kk.zzb()),
                                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                                 blnError = true;
@@ -636,7 +636,7 @@ namespace w
 
                                         if (intRet != 0)
                                         {
-                                            MessageBox.Show(Conversions.ToString(e.xfx(intRet)),
+                                            MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRet)),
                                                             (string)(g.kk.zzb()),
                                                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                                             blnError = true;
@@ -724,7 +724,7 @@ namespace w
 
                     Application.DoEvents();
 
-                    e.BlinkLabel(dispStatus);
+                    EtcFunction.BlinkLabel(dispStatus);
 
                     bool blnError = false;
                     // Keeps polling with CRWLEnq while RSP1 equals RSP1ZanCard. Any non-'0' RSP2
