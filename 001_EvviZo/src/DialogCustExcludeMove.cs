@@ -19,13 +19,13 @@ namespace EvviZo
 
         private string str_work1;
         private string str_work2;
-        internal w.a cls_custom;
+        internal w.CustomerRecord cls_custom;
         public bool is_execluded;
         public bool is_del_face;
         public bool is_moved;
         public string cust_no_movedest;
 
-        internal DialogCustExcludeMove(w.a clsCustom)
+        internal DialogCustExcludeMove(w.CustomerRecord clsCustom)
         {
             Load += DialogCustExcludeMove_Load;
             Shown += DialogCustExcludeMove_Shown;
@@ -33,7 +33,7 @@ namespace EvviZo
             str_work2 = "";
             // This placeholder is always replaced by the constructor argument after
             // InitializeComponent.
-            cls_custom = new w.a();
+            cls_custom = new w.CustomerRecord();
             is_execluded = false;
             is_del_face = false;
             is_moved = false;

@@ -2280,7 +2280,7 @@ namespace EvviZo
 
         public static readonly int IDX_REGISTERED_ADDRESS = 0;
 
-        internal global::w.a ObjFormState;
+        internal global::w.CustomerRecord ObjFormState;
 
         public int mode;
 

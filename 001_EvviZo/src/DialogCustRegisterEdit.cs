@@ -19,7 +19,7 @@ namespace EvviZo
         internal bool is_face_edit;
 
         /// <summary>登録・編集した顧客</summary>
-        internal global::w.a bbp
+        internal global::w.CustomerRecord bbp
         {
             get
             {
@@ -32,7 +32,7 @@ namespace EvviZo
         /// </summary>
         public DialogCustRegisterEdit()
         {
-            this.ObjFormState = new global::w.a();
+            this.ObjFormState = new global::w.CustomerRecord();
             this.mode = MODE_SET_CUSTNUMBER;
             this.Init();
         }
@@ -40,7 +40,7 @@ namespace EvviZo
         /// <summary>
         /// 編集（表示中の顧客の写し）
         /// </summary>
-        internal DialogCustRegisterEdit(global::w.a cust)
+        internal DialogCustRegisterEdit(global::w.CustomerRecord cust)
         {
             this.ObjFormState = cust.mw();
             this.mode = MODE_EDIT_CUSTDATA;
@@ -50,7 +50,7 @@ namespace EvviZo
         /// <summary>
         /// 分割先の顧客の登録（番号は作成済み、内容をここで保存する）
         /// </summary>
-        internal DialogCustRegisterEdit(ref global::w.a cust, bool is_split)
+        internal DialogCustRegisterEdit(ref global::w.CustomerRecord cust, bool is_split)
         {
             this.ObjFormState = cust;
             this.mode = is_split ? MODE_EDIT_CUSTDATA_SPLIT : MODE_EDIT_CUSTDATA;
@@ -2238,7 +2238,7 @@ namespace EvviZo
         // 顧客の内容を画面へ
         private void ShowCustData()
         {
-            global::w.a cust = this.ObjFormState;
+            global::w.CustomerRecord cust = this.ObjFormState;
             this.lbl_new_cust_no.Text = cust.mf;
             this.tbx_custname_family.Text = cust.x;
             this.tbx_custname_first.Text = cust.mh;
@@ -2253,7 +2253,7 @@ namespace EvviZo
         // 画面の内容を顧客へ
         private void ReadCustData()
         {
-            global::w.a cust = this.ObjFormState;
+            global::w.CustomerRecord cust = this.ObjFormState;
             cust.x = this.tbx_custname_family.Text.Trim();
             cust.mh = this.tbx_custname_first.Text.Trim();
             cust.g = this.tbx_custname_family_kana.Text.Trim();
@@ -2267,7 +2267,7 @@ namespace EvviZo
         // 分割先の顧客の内容を保存する
         private bool SaveSplitCustData()
         {
-            global::w.a cust = this.ObjFormState;
+            global::w.CustomerRecord cust = this.ObjFormState;
             string sql = "UPDATE " + global::w.ac.TBL_CUSTDATA + " SET "
                 + global::g.kk.zqk() + " = @x, " + global::g.kk.zql() + " = @mh, "
                 + global::g.kk.aaug() + " = @g, " + global::g.kk.aauh() + " = @c, "

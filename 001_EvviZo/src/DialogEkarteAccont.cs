@@ -1790,9 +1790,9 @@ namespace EvviZo {
         private int o_flag_transfer;
         private string ohBizSysPeaks8;
 
-        private global::w.a ohOwnerItem;
+        private global::w.CustomerRecord ohOwnerItem;
 
-        private global::w.x ohKarteItem;
+        private global::w.PetRecord ohKarteItem;
         private string ohSpecNum;
         private DataTable ohTableVFD;
         private DataTable ohTableVFD_caption;
@@ -1856,7 +1856,7 @@ namespace EvviZo {
         /// The parameters are applied afterwards, so -1 stays the "new bill" marker unless an id is
         /// passed.
         /// </summary>
-        internal DialogEkarteAccont(int ParamSpecId, string ParamBizSys, global::w.a ParamOwnerItem, global::w.x ParamKarteItem) {
+        internal DialogEkarteAccont(int ParamSpecId, string ParamBizSys, global::w.CustomerRecord ParamOwnerItem, global::w.PetRecord ParamKarteItem) {
             this.Load += new EventHandler(this.DialogEkarteAccont_Load);
             this.ohScenesCornerPoints1 = Color.FromArgb(255, 230, 255);
             this.ohScenesCornerPoints1A = Color.FromArgb(238, 255, 238);

@@ -16,8 +16,8 @@ namespace EvviZo
     {
         private int m_consult_id;
         private string m_PetID;
-        private global::w.a m_KarteBasicForm;
-        private global::w.x m_ConsultBasicForm;
+        private global::w.CustomerRecord m_KarteBasicForm;
+        private global::w.PetRecord m_ConsultBasicForm;
         private DataTable m_dtMedicine;
         private DataTable m_dtPsItems;
         private int m_edit_index;
@@ -44,7 +44,7 @@ namespace EvviZo
         private bool m_treat_edited;
         private string m_param_label_caption;
 
-        internal DialogEkarteTreatAndPs(int consult_id, string petid, global::w.a KBI, global::w.x CBI, int from_flag)
+        internal DialogEkarteTreatAndPs(int consult_id, string petid, global::w.CustomerRecord KBI, global::w.PetRecord CBI, int from_flag)
         {
             Load += DialogEkarte_ShokaiPsTreat_Load;
             Shown += DialogEkarte_ShokaiPsTreat_Shown;
@@ -84,7 +84,7 @@ namespace EvviZo
             m_FromSpecflag = from_flag;
         }
 
-        internal DialogEkarteTreatAndPs(int consult_id, string petid, global::w.a KBI, global::w.x CBI, int from_flag, DataRow dr_edit)
+        internal DialogEkarteTreatAndPs(int consult_id, string petid, global::w.CustomerRecord KBI, global::w.PetRecord CBI, int from_flag, DataRow dr_edit)
         {
             Load += DialogEkarte_ShokaiPsTreat_Load;
             Shown += DialogEkarte_ShokaiPsTreat_Shown;

@@ -8,7 +8,7 @@ using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using w;
 
-using clsPetOwnerInfo = w.x;
+using clsPetOwnerInfo = w.PetRecord;
 
 namespace EvviZo
 {

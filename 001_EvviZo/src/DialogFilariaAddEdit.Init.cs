@@ -855,7 +855,7 @@ namespace EvviZo
 		/// <summary>
 		/// New heartworm prevention record for the pet on the given day.
 		/// </summary>
-		internal DialogFilariaAddEdit(w.x pet, string consult_date, bool list_mode) : this()
+		internal DialogFilariaAddEdit(w.PetRecord pet, string consult_date, bool list_mode) : this()
 		{
 			m_clspetown = pet;
 			m_consult_date = consult_date;
@@ -868,7 +868,7 @@ namespace EvviZo
 		/// <summary>
 		/// Edit of a saved prevention record: row is its row as FormConsultHistory reads it.
 		/// </summary>
-		internal DialogFilariaAddEdit(w.x pet, DataRow row, bool list_mode) : this()
+		internal DialogFilariaAddEdit(w.PetRecord pet, DataRow row, bool list_mode) : this()
 		{
 			m_clspetown = pet;
 			m_consult_date = "";

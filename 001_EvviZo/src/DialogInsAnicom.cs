@@ -1616,7 +1616,7 @@ namespace EvviZo
 		}
 		internal DataSet_SpecIns spec_ins;
 		public bool is_registered;
-		private global::w.x account_info;
+		private global::w.PetRecord account_info;
 		private string date_from_str;
 		private string date_from_str2;
 		private string date_to_str;
@@ -1683,7 +1683,7 @@ namespace EvviZo
 		/// accepted by check_date_range. Conversions.ToDate throws on text that is not a date, so
 		/// both must be valid.
 		/// </summary>
-		internal DialogInsAnicom(DataSet_SpecIns spec_ins_data, global::w.x account, string from_date, string to_date, bool sales_edit)
+		internal DialogInsAnicom(DataSet_SpecIns spec_ins_data, global::w.PetRecord account, string from_date, string to_date, bool sales_edit)
 		{
 			Load += new EventHandler(dxk);
 			spec_ins = default(DataSet_SpecIns);

@@ -927,7 +927,7 @@ namespace EvviZo {
         private System.Collections.Generic.List<System.Collections.ArrayList> list_arrays;
         private System.Collections.Generic.List<string[]> list_newitems;
         public System.Collections.Generic.List<string[]> kensa_data_newitem;
-        private global::w.x setting;
+        private global::w.PetRecord setting;
         private int format_count;
         private int list_index;
         // Teszt adatok

@@ -775,7 +775,7 @@ namespace EvviZo
 		/// <summary>
 		/// New blood-test record of the pet on the given day.
 		/// </summary>
-		internal DialogKensaAddEdit(string kensa_date, global::w.x pet)
+		internal DialogKensaAddEdit(string kensa_date, global::w.PetRecord pet)
 		{
 			Init(kensa_date, pet);
 			kensa_id = -1;
@@ -784,13 +784,13 @@ namespace EvviZo
 		/// <summary>
 		/// Edit of the saved blood-test record kensa_id.
 		/// </summary>
-		internal DialogKensaAddEdit(string kensa_date, global::w.x pet, int kensa_id)
+		internal DialogKensaAddEdit(string kensa_date, global::w.PetRecord pet, int kensa_id)
 		{
 			Init(kensa_date, pet);
 			this.kensa_id = kensa_id;
 		}
 
-		private void Init(string kensa_date, global::w.x pet)
+		private void Init(string kensa_date, global::w.PetRecord pet)
 		{
 			dt_exam_format = new System.Data.DataTable();
 			dt_kensa_data = new System.Data.DataTable();

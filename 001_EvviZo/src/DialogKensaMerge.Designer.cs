@@ -79,7 +79,7 @@ namespace EvviZo
 
         private DataTable dtKensaData;
 
-        private global::w.x ownerInfo;
+        private global::w.PetRecord ownerInfo;
 
         private int maxFocusRow;
 
@@ -497,7 +497,7 @@ namespace EvviZo
             maxFocusStyleName = "MaxFocus";
         }
 
-        internal DialogKensaMerge(DataTable dtData, DataTable dtMaster, global::w.x info)
+        internal DialogKensaMerge(DataTable dtData, DataTable dtMaster, global::w.PetRecord info)
         {
             Load += DialogKensaMerge_Load;
             Shown += DialogKensaMerge_Shown;

@@ -785,7 +785,7 @@ namespace EvviZo
 		/// <summary>
 		/// Edit of a saved rabies record: row is its row as FormConsultHistory reads it.
 		/// </summary>
-		internal DialogKyokenAddEdit(w.x pet, DataRow row)
+		internal DialogKyokenAddEdit(w.PetRecord pet, DataRow row)
 		{
 			Init();
 			targetPetID = Conversions.ToString(pet.w);

@@ -129,7 +129,7 @@ namespace EvviZo
 
 		public int nomi_id;
 
-		private w.x m_combo_helper;
+		private w.PetRecord m_combo_helper;
 
 		public bool is_registered;
 

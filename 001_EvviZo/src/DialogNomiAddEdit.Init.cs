@@ -502,7 +502,7 @@ namespace EvviZo
 		/// <summary>
 		/// New flea record for the pet on the given day (the karte's consultation day).
 		/// </summary>
-		internal DialogNomiAddEdit(w.x pet, string consult_date, bool list_mode)
+		internal DialogNomiAddEdit(w.PetRecord pet, string consult_date, bool list_mode)
 		{
 			Init(pet, list_mode);
 			m_consult_date = consult_date;
@@ -520,7 +520,7 @@ namespace EvviZo
 		/// <summary>
 		/// Edit of a saved flea record: row is its TBL_NOMI row, as FormConsultHistory reads it.
 		/// </summary>
-		internal DialogNomiAddEdit(w.x pet, DataRow row, bool list_mode)
+		internal DialogNomiAddEdit(w.PetRecord pet, DataRow row, bool list_mode)
 		{
 			Init(pet, list_mode);
 			m_table = row.Table;
@@ -530,7 +530,7 @@ namespace EvviZo
 			m_mode = 1;
 		}
 
-		private void Init(w.x pet, bool list_mode)
+		private void Init(w.PetRecord pet, bool list_mode)
 		{
 			m_id_map = new Dictionary<int, int>();
 			is_registered = false;

@@ -9,7 +9,7 @@ using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using App.Settings;
 using g;
-using DisplayOptions = w.x;
+using DisplayOptions = w.PetRecord;
 using MasterDataCache = w.ag;
 
 namespace EvviZo

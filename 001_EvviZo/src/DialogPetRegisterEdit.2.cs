@@ -17,26 +17,26 @@ namespace EvviZo
 	public partial class DialogPetRegisterEdit
 	{
 		// The customer's pets, the customer and the pet edited (-1: a new pet).
-		private List<global::w.x> m_pets;
+		private List<global::w.PetRecord> m_pets;
 
-		private global::w.a m_cust;
+		private global::w.CustomerRecord m_cust;
 
 		private int m_edit_index;
 
 		/// <summary>
 		/// ペットの追加・編集（顧客のペット一覧、顧客、MODE_*、表示位置、編集するペットの番号）
 		/// </summary>
-		internal DialogPetRegisterEdit(List<global::w.x> pets, global::w.a cust, int mode, Point location, int index)
+		internal DialogPetRegisterEdit(List<global::w.PetRecord> pets, global::w.CustomerRecord cust, int mode, Point location, int index)
 		{
-			this.m_pets = pets ?? new List<global::w.x>();
-			this.m_cust = cust ?? new global::w.a();
+			this.m_pets = pets ?? new List<global::w.PetRecord>();
+			this.m_cust = cust ?? new global::w.CustomerRecord();
 			this.mode = mode;
 			this.m_location = location;
 			this.m_edit_index = index;
 			this.m_species = new SpeciesItemRef();
 			this.m_species.m_breed_id_scheme = this.m_cust.mf + "-";
 			this.m_breed_list = new List<BreedItemRef>();
-			foreach (global::w.x pet in this.m_pets)
+			foreach (global::w.PetRecord pet in this.m_pets)
 			{
 				BreedItemRef item = new BreedItemRef();
 				item.m_id = pet.aao;
@@ -1994,7 +1994,7 @@ namespace EvviZo
 			this.cbbx_kind.Items.AddRange(global::w.ag.GetPetKindNameList().ToArray());
 			if (this.m_edit_index >= 0 && this.m_edit_index < this.m_pets.Count)
 			{
-				global::w.x pet = this.m_pets[this.m_edit_index];
+				global::w.PetRecord pet = this.m_pets[this.m_edit_index];
 				this.m_breed.m_id = pet.aao;
 				this.tbx_petname.Text = pet.c;
 				this.tbx_petname_kana.Text = pet.g;

@@ -392,12 +392,12 @@ namespace EvviZo
 			}
 		}
 
-		internal DialogPrintSettingHospCard(global::w.a client, global::w.x pet, DataRow row)
+		internal DialogPrintSettingHospCard(global::w.CustomerRecord client, global::w.PetRecord pet, DataRow row)
 		{
 			base.Load += new EventHandler(this.DialogPrintSettingHospCard_Load);
 			base.Shown += new EventHandler(this.DialogPrintSettingHospCard_Shown);
-			this.clientData = new global::w.a();
-			this.petData = new global::w.x();
+			this.clientData = new global::w.CustomerRecord();
+			this.petData = new global::w.PetRecord();
 			this.settingRow = null;
 			this.lNumberPages = 2;
 			this.prtName = "";
@@ -687,7 +687,7 @@ namespace EvviZo
 				bool flag8 = this.petData.abe.Count > 0;
 				if (flag8)
 				{
-					global::w.w photo = this.petData.abe[checked(this.petData.abe.Count - 1)];
+					global::w.FaceImage photo = this.petData.abe[checked(this.petData.abe.Count - 1)];
 					string text2 = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)kk.aaqs() + Conversions.ToString(photo.a) + (string)kk.aaqr());
 					bool flag9 = File.Exists(text2);
 					if (flag9)
@@ -913,9 +913,9 @@ namespace EvviZo
 		[AccessedThroughProperty("Label3")]
 		private Label _Label3;
 
-		private global::w.a clientData;
+		private global::w.CustomerRecord clientData;
 
-		private global::w.x petData;
+		private global::w.PetRecord petData;
 
 		private DataRow settingRow;
 

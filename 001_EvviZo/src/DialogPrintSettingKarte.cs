@@ -28,7 +28,7 @@ namespace EvviZo
             }
         }
 
-        internal DialogPrintSettingKarte(w.a data_karte, w.x data_header_print) : base()
+        internal DialogPrintSettingKarte(w.CustomerRecord data_karte, w.PetRecord data_header_print) : base()
         {
             // Load and Shown are hooked before InitializeComponent so that they are already in
             // place when the form is first shown.
@@ -267,8 +267,8 @@ namespace EvviZo
 
         internal virtual System.Windows.Forms.Button btn_dummy { get; [MethodImpl(MethodImplOptions.Synchronized)] set; }
 
-        internal w.a data_karte = new w.a();
-        internal w.x data_header_print = new w.x();
+        internal w.CustomerRecord data_karte = new w.CustomerRecord();
+        internal w.PetRecord data_header_print = new w.PetRecord();
 
         // 印刷プリンタ情報      
         private string prt_printername = "";           // プリンタ名

@@ -752,9 +752,9 @@ namespace EvviZo
 			this.pnl_msg_r.Visible = true;
 			this.lbl_msg_r.Text = "カードを入れてください。";
 			this.lbl_msg_r.Update();
-			v.sBln_RWCancel = false;
+			RewriteCard.sBln_RWCancel = false;
 			string data = "";
-			int ret = v.setCardInReWriteABS(ref data);
+			int ret = RewriteCard.setCardInReWriteABS(ref data);
 			if (ret == 0)
 			{
 				this.lbl_status_r.Text = data;
@@ -766,7 +766,7 @@ namespace EvviZo
 			}
 			Label message = this.lbl_msg_r;
 			Label status = this.lbl_status_r;
-			v.cardOutReWriteABS(ref message, ref status);
+			RewriteCard.cardOutReWriteABS(ref message, ref status);
 			if (this.pmbln_Paper && ret == 0)
 			{
 				this.Close();
@@ -779,9 +779,9 @@ namespace EvviZo
 			this.pnl_msg_w.Visible = true;
 			this.lbl_msg_w.Text = "カードを入れてください。";
 			this.lbl_msg_w.Update();
-			v.sBln_RWCancel = false;
+			RewriteCard.sBln_RWCancel = false;
 			string data = "";
-			int ret = v.setCardInReWriteABS(ref data);
+			int ret = RewriteCard.setCardInReWriteABS(ref data);
 			if (ret != 0)
 			{
 				this.lbl_msg_w.Text = ret == -1 ? "中止しました。" : "カードを読み取れませんでした。";
@@ -792,7 +792,7 @@ namespace EvviZo
 				this.lbl_msg_w.Text = "別のカルテ番号のカードです。上書きするときは「上書きする」にチェックしてください。";
 				Label message0 = this.lbl_msg_w;
 				Label status0 = this.lbl_status_w;
-				v.cardOutReWriteABS(ref message0, ref status0);
+				RewriteCard.cardOutReWriteABS(ref message0, ref status0);
 				return;
 			}
 			List<string> lines = new List<string>();
@@ -809,7 +809,7 @@ namespace EvviZo
 			string printText = string.Join("\r\n", lines.ToArray());
 			string writeText = this.prm_sPrintConfig.aao;
 			short startLine = 1;
-			if (v.setPrintReWriteABS(ref startLine, ref writeText, ref printText) == 1)
+			if (RewriteCard.setPrintReWriteABS(ref startLine, ref writeText, ref printText) == 1)
 			{
 				this.lCompPRM_RewriteCount++;
 				this.lbl_msg_w.Text = "印刷しました。";
@@ -820,7 +820,7 @@ namespace EvviZo
 			}
 			Label message = this.lbl_msg_w;
 			Label status = this.lbl_status_w;
-			v.cardOutReWriteABS(ref message, ref status);
+			RewriteCard.cardOutReWriteABS(ref message, ref status);
 		}
 
 		private void tbx_comment_TextChanged(object sender, EventArgs e)
@@ -894,10 +894,10 @@ namespace EvviZo
 
 		private void btn_cleaning_start_Click(object sender, EventArgs e)
 		{
-			v.sBln_RWCancel = false;
+			RewriteCard.sBln_RWCancel = false;
 			Label status = this.lbl_cleaning_status;
 			Button cancel = this.btn_cleaning_cancel;
-			v._setCardCleaningReWriteABS(ref status, ref cancel);
+			RewriteCard._setCardCleaningReWriteABS(ref status, ref cancel);
 		}
 	}
 }

@@ -19,8 +19,8 @@ namespace EvviZo
 		private readonly string sTAG_001 = (string)kk.ausu();
 
 		private string prm_object_name = "";
-		private w.a prm_sSYSConfig;
-		private w.x prm_sPrintConfig;
+		private w.CustomerRecord prm_sSYSConfig;
+		private w.PetRecord prm_sPrintConfig;
 
 		private string sPRM_NAME = "";
 
@@ -51,7 +51,7 @@ namespace EvviZo
 		private PictureBox B_pc = null;
 		private int prmSelectIndex = -1;
 
-		internal DialogRewriteRW(string param_object_name, w.a sSysConfig, w.x sPrintConfig, string comment1, string comment3, string comment2)
+		internal DialogRewriteRW(string param_object_name, w.CustomerRecord sSysConfig, w.PetRecord sPrintConfig, string comment1, string comment3, string comment2)
 		{
 			Load += DialogRewriteRW_Load;
 			Shown += DialogRewriteRW_Shown;
@@ -72,7 +72,7 @@ namespace EvviZo
 		/// stored in swapped field order, just as comment2 and comment3 are in the other
 		/// constructor.
 		/// </summary>
-		internal DialogRewriteRW(string param_object_name, w.a sSysConfig, w.x sPrintConfig, System.Collections.Generic.List<string> lstComment1, System.Collections.Generic.List<string> lstComment3, System.Collections.Generic.List<string> lstComment2)
+		internal DialogRewriteRW(string param_object_name, w.CustomerRecord sSysConfig, w.PetRecord sPrintConfig, System.Collections.Generic.List<string> lstComment1, System.Collections.Generic.List<string> lstComment3, System.Collections.Generic.List<string> lstComment2)
 		{
 			Load += DialogRewriteRW_Load;
 			Shown += DialogRewriteRW_Shown;
@@ -96,10 +96,10 @@ namespace EvviZo
 		/// </summary>
 		private void DialogRewriteRW_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
 		{
-			if (v.sBln_DLLActiveFlag == true)
+			if (RewriteCard.sBln_DLLActiveFlag == true)
 			{
-				v.CRWTerminate();
-				v.sBln_DLLActiveFlag = false;
+				RewriteCard.CRWTerminate();
+				RewriteCard.sBln_DLLActiveFlag = false;
 			}
 		}
 
@@ -133,7 +133,7 @@ namespace EvviZo
 		/// </summary>
 		private void Button3_Click(object sender, EventArgs e)
 		{
-			v.sBln_RWCancel = true;
+			RewriteCard.sBln_RWCancel = true;
 		}
 
 		/// <summary>
@@ -463,7 +463,7 @@ namespace EvviZo
 
 			// The flag is cleared before ag.xju() and the open call. As a result, the port is
 			// always opened here, even if it was active before.
-			v.sBln_DLLActiveFlag = false;
+			RewriteCard.sBln_DLLActiveFlag = false;
 			lbl_cleaning_status.Text = (string)kk.auqt();
 			lbl_cleaning_status.Update();
 			w.EtcFunction.Sleep(500L);
@@ -471,27 +471,27 @@ namespace EvviZo
 			ag.xju();
 
 			int intRet;
-			if (!v.sBln_DLLActiveFlag)
+			if (!RewriteCard.sBln_DLLActiveFlag)
 			{
-				intRet = v.CRWInitialize2(v.ComParaRW.Port, v.ComParaRW.Baudrate, v.ComParaRW.Parity, v.ComParaRW.StopBit, v.ComParaRW.TimeOut);
+				intRet = RewriteCard.CRWInitialize2(RewriteCard.ComParaRW.Port, RewriteCard.ComParaRW.Baudrate, RewriteCard.ComParaRW.Parity, RewriteCard.ComParaRW.StopBit, RewriteCard.ComParaRW.TimeOut);
 				if (intRet != 0)
 				{
-					System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					System.Windows.Forms.MessageBox.Show(RewriteCard.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					blnError = true;
 				}
 			}
 
 			if (!blnError)
 			{
-				v.sBln_DLLActiveFlag = true;
+				RewriteCard.sBln_DLLActiveFlag = true;
 				lbl_cleaning_status.Text = (string)kk.auqv();
 				lbl_cleaning_status.Update();
 				w.EtcFunction.Sleep(200L);
 
-				intRet = v.CRWSetCommunicateRetry(v.ComParaRW.ComRetry);
+				intRet = RewriteCard.CRWSetCommunicateRetry(RewriteCard.ComParaRW.ComRetry);
 				if (intRet != 0)
 				{
-					System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+					System.Windows.Forms.MessageBox.Show(RewriteCard.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				}
 				else
 				{
@@ -499,14 +499,14 @@ namespace EvviZo
 					lbl_cleaning_status.Update();
 					w.EtcFunction.Sleep(200L);
 
-					intRet = v.CRWLInitialize2(ref RSP[0], 49, 49);
+					intRet = RewriteCard.CRWLInitialize2(ref RSP[0], 49, 49);
 					if (intRet != 0)
 					{
-						System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+						System.Windows.Forms.MessageBox.Show(RewriteCard.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					}
 					else if ((RSP[1] != 48) | (RSP[2] != 48))
 					{
-						System.Windows.Forms.MessageBox.Show((string)kk.zzl() + v.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + v.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + v.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+						System.Windows.Forms.MessageBox.Show((string)kk.zzl() + RewriteCard.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + RewriteCard.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + RewriteCard.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					}
 					else
 					{
@@ -517,17 +517,17 @@ namespace EvviZo
 						{
 							Application.DoEvents();
 
-							intRet = v.CRWLReadStatus(ref RSP[0]);
+							intRet = RewriteCard.CRWLReadStatus(ref RSP[0]);
 							if (intRet != 0)
 							{
-								System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+								System.Windows.Forms.MessageBox.Show(RewriteCard.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 								blnError = true;
 								break;
 							}
 
 							if ((RSP[1] != 48) | (RSP[2] != 48))
 							{
-								System.Windows.Forms.MessageBox.Show((string)kk.auqx() + v.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + v.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + v.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+								System.Windows.Forms.MessageBox.Show((string)kk.auqx() + RewriteCard.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + RewriteCard.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + RewriteCard.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 								blnError = true;
 								break;
 							}
@@ -539,14 +539,14 @@ namespace EvviZo
 							lbl_cleaning_status.Update();
 							w.EtcFunction.Sleep(200L);
 
-							intRet = v.CRWLSetPrint2(ref RSP[0], bPrint, 48, 49, 48);
+							intRet = RewriteCard.CRWLSetPrint2(ref RSP[0], bPrint, 48, 49, 48);
 							if (intRet != 0)
 							{
-								System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+								System.Windows.Forms.MessageBox.Show(RewriteCard.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 							}
 							else if ((RSP[1] != 48) | (RSP[2] != 48))
 							{
-								System.Windows.Forms.MessageBox.Show((string)kk.auqz() + v.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + v.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + v.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+								System.Windows.Forms.MessageBox.Show((string)kk.auqz() + RewriteCard.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + RewriteCard.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + RewriteCard.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 							}
 							else
 							{
@@ -556,18 +556,18 @@ namespace EvviZo
 
 								// checked throws OverflowException if the configured retry count
 								// is outside 0 to 255.
-								intRet = v.CRWLSetRetry(ref RSP[0], checked((byte)v.ComParaRW.Retry));
+								intRet = RewriteCard.CRWLSetRetry(ref RSP[0], checked((byte)RewriteCard.ComParaRW.Retry));
 								if (intRet != 0)
 								{
-									System.Windows.Forms.MessageBox.Show(v.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+									System.Windows.Forms.MessageBox.Show(RewriteCard.getDecordDLLReturnCode(ref intRet), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 								}
 								else if ((RSP[1] != 48) | (RSP[2] != 48))
 								{
-									System.Windows.Forms.MessageBox.Show((string)kk.aurb() + v.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + v.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + v.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+									System.Windows.Forms.MessageBox.Show((string)kk.aurb() + RewriteCard.getDecordRSP1(ref RSP[0]) + (string)kk.zzd() + RewriteCard.getDecordRSP2(ref RSP[1]) + (string)kk.zze() + RewriteCard.getDecordRSP3(ref RSP[2]), (string)kk.auqu(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 								}
 								else
 								{
-									v.sBln_RWInitFlag = true;
+									RewriteCard.sBln_RWInitFlag = true;
 									lbl_cleaning_status.Text = (string)kk.aurc();
 									lbl_cleaning_status.Update();
 								}
@@ -579,10 +579,10 @@ namespace EvviZo
 
 			// If any step failed, the port opened here is closed again. sBln_RWInitFlag is set
 			// true only when every step has succeeded.
-			if (v.sBln_RWInitFlag == false && v.sBln_DLLActiveFlag == true)
+			if (RewriteCard.sBln_RWInitFlag == false && RewriteCard.sBln_DLLActiveFlag == true)
 			{
-				v.CRWTerminate();
-				v.sBln_DLLActiveFlag = false;
+				RewriteCard.CRWTerminate();
+				RewriteCard.sBln_DLLActiveFlag = false;
 			}
 		}
 
@@ -668,12 +668,12 @@ namespace EvviZo
 
 		private void btn_cancel_w_Click(object sender, EventArgs e)
 		{
-			v.sBln_RWCancel = true;
+			RewriteCard.sBln_RWCancel = true;
 		}
 
 		private void btn_cleaning_cancel_Click(object sender, EventArgs e)
 		{
-			v.sBln_RWCancel = true;
+			RewriteCard.sBln_RWCancel = true;
 		}
 	}
 }

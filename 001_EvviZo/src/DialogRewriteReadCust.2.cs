@@ -154,11 +154,11 @@ namespace EvviZo
         {
             this.lbl_cust_name.Text = "";
             this.lbl_msg.Text = "カードを入れてください。";
-            global::w.v.sBln_RWInitFlag = false;
-            global::w.v.sBln_RWCancel = false;
+            global::w.RewriteCard.sBln_RWInitFlag = false;
+            global::w.RewriteCard.sBln_RWCancel = false;
             global::w.ag.xju();
-            int ret = global::w.v.setInitReWriteABS();
-            if (!global::w.v.sBln_RWInitFlag)
+            int ret = global::w.RewriteCard.setInitReWriteABS();
+            if (!global::w.RewriteCard.sBln_RWInitFlag)
             {
                 this.lbl_status.Text = Conversions.ToString(global::w.EtcFunction.xfx(ret));
             }
@@ -166,7 +166,7 @@ namespace EvviZo
 
         private void DialogRewriteReadCust_Shown(object sender, EventArgs e)
         {
-            if (global::w.v.sBln_RWInitFlag)
+            if (global::w.RewriteCard.sBln_RWInitFlag)
             {
                 this.StartReadTimer();
             }
@@ -177,7 +177,7 @@ namespace EvviZo
         {
             this.StopReadTimer();
             string data = "";
-            int ret = global::w.v.setCardInReWriteABS(ref data);
+            int ret = global::w.RewriteCard.setCardInReWriteABS(ref data);
             if (ret == 0)
             {
                 this.readData = data.Trim();
@@ -185,7 +185,7 @@ namespace EvviZo
                 this.lbl_cust_name.Text = this.readData;
                 Label message = this.lbl_msg;
                 Label status = this.lbl_status;
-                global::w.v.cardOutReWriteABS(ref message, ref status);
+                global::w.RewriteCard.cardOutReWriteABS(ref message, ref status);
                 this.DialogResult = DialogResult.OK;
                 this.Close();
             }
@@ -201,7 +201,7 @@ namespace EvviZo
 
         private void btn_cancel_Click(object sender, EventArgs e)
         {
-            global::w.v.sBln_RWCancel = true;
+            global::w.RewriteCard.sBln_RWCancel = true;
             this.StopReadTimer();
         }
     }

@@ -36,10 +36,10 @@ namespace EvviZo
             // The close button also ends up here through Close(). The flag ensures CRWTerminate
             // runs once per activation.
             this.StopReadTimer();
-            if (global::w.v.sBln_DLLActiveFlag)
+            if (global::w.RewriteCard.sBln_DLLActiveFlag)
             {
-                global::w.v.CRWTerminate();
-                global::w.v.sBln_DLLActiveFlag = false;
+                global::w.RewriteCard.CRWTerminate();
+                global::w.RewriteCard.sBln_DLLActiveFlag = false;
             }
         }
 
@@ -49,10 +49,10 @@ namespace EvviZo
             // The timer is stopped before the driver is released, so no tick polls the reader
             // afterwards.
             this.StopReadTimer();
-            if (global::w.v.sBln_DLLActiveFlag)
+            if (global::w.RewriteCard.sBln_DLLActiveFlag)
             {
-                global::w.v.CRWTerminate();
-                global::w.v.sBln_DLLActiveFlag = false;
+                global::w.RewriteCard.CRWTerminate();
+                global::w.RewriteCard.sBln_DLLActiveFlag = false;
             }
             this.Close();
         }

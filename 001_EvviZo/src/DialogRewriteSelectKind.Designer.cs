@@ -177,8 +177,8 @@ public partial class DialogRewriteSelectKind : Form
       base.Text = base.Text + GlobalState.kk.aelt() + sBtnClickedKind + GlobalState.kk.aeoy();
       Update();
       Application.DoEvents();
-      global::w.v.sBln_RWInitFlag = false;
-      global::w.v.sBln_RWCancel = false;
+      global::w.RewriteCard.sBln_RWInitFlag = false;
+      global::w.RewriteCard.sBln_RWCancel = false;
       global::w.ag.xju();
       Cursor = Cursors.WaitCursor;
       switch (sBtnClickedKind)
@@ -212,7 +212,7 @@ public partial class DialogRewriteSelectKind : Form
          }
       }
 
-      iButtonIndex = global::w.v.setInitReWriteABS(result_kind);
+      iButtonIndex = global::w.RewriteCard.setInitReWriteABS(result_kind);
       Cursor = Cursors.Default;
       Close();
    }

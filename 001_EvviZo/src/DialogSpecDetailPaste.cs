@@ -11,7 +11,7 @@ using C1.Win.C1Command;
 using C1.Win.C1FlexGrid;
 using Microsoft.VisualBasic.CompilerServices;
 using App.Settings;
-using DisplayOptions = w.x;
+using DisplayOptions = w.PetRecord;
 
 namespace EvviZo
 {

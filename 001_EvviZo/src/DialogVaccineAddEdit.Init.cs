@@ -1169,7 +1169,7 @@ namespace EvviZo
 		/// New vaccination (or vaccination check) of the pet: the vaccine offered first, the day,
 		/// the vaccine kinds of the kind list, and which pages the dialog shows.
 		/// </summary>
-		internal DialogVaccineAddEdit(global::w.x pet, string vac_name, string consult_date, string[] vac_types, bool can_add, bool list_mode, DispMode mode)
+		internal DialogVaccineAddEdit(global::w.PetRecord pet, string vac_name, string consult_date, string[] vac_types, bool can_add, bool list_mode, DispMode mode)
 		{
 			Init(pet, mode);
 			_jTexts = vac_types;
@@ -1185,7 +1185,7 @@ namespace EvviZo
 		/// Edit of a saved vaccination: row is its row as FormConsultHistory reads it; is_vac
 		/// tells a vaccination from a vaccination check.
 		/// </summary>
-		internal DialogVaccineAddEdit(global::w.x pet, System.Data.DataRow row, bool is_vac)
+		internal DialogVaccineAddEdit(global::w.PetRecord pet, System.Data.DataRow row, bool is_vac)
 		{
 			Init(pet, is_vac ? DispMode.Vac : DispMode.VacChk);
 			_jSelrow = row;
@@ -1193,7 +1193,7 @@ namespace EvviZo
 			m_consult_date = "";
 		}
 
-		private void Init(global::w.x pet, DispMode mode)
+		private void Init(global::w.PetRecord pet, DispMode mode)
 		{
 			m_is_registered = false;
 			is_edited = false;

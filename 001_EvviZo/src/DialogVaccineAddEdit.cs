@@ -30,7 +30,7 @@ namespace EvviZo
 
         private IContainer components;
 
-        private global::w.x _jHelper;
+        private global::w.PetRecord _jHelper;
 
         internal string m_param_text;
 

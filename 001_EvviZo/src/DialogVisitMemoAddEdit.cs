@@ -68,8 +68,8 @@ namespace EvviZo
       /// Only one of visit_ and visitmemo_row_ is set, depending on which constructor ran; the
       /// other stays null.
       /// </summary>
-      private w.a visit_ = null;
-      private w.x visitmemo_ = null;
+      private w.CustomerRecord visit_ = null;
+      private w.PetRecord visitmemo_ = null;
       private DataRow visitmemo_row_ = null;
       internal Boolean is_done_ = false;
       #endregion
@@ -81,7 +81,7 @@ namespace EvviZo
       /// <summary>
       /// Used to add a memo for the given visit; visitmemo_row_ stays null.
       /// </summary>
-      internal DialogVisitMemoAddEdit(w.a visit, w.x visitmemo)
+      internal DialogVisitMemoAddEdit(w.CustomerRecord visit, w.PetRecord visitmemo)
       {
          this.Load += DialogVisitMemoAddEdit_Load;
          this.Shown += DialogVisitMemoAddEdit_Shown;
@@ -100,7 +100,7 @@ namespace EvviZo
       /// <summary>
       /// Used to edit an existing memo row; visit_ stays null.
       /// </summary>
-      internal DialogVisitMemoAddEdit(DataRow visitmemo_row, w.x visitmemo)
+      internal DialogVisitMemoAddEdit(DataRow visitmemo_row, w.PetRecord visitmemo)
       {
          this.Load += DialogVisitMemoAddEdit_Load;
          this.Shown += DialogVisitMemoAddEdit_Shown;

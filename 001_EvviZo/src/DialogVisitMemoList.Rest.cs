@@ -46,7 +46,7 @@ namespace EvviZo
          {
             return;
          }
-         using (DialogVisitMemoAddEdit dlg = new DialogVisitMemoAddEdit(this.customer_names_table_.Rows[idx], new w.x()))
+         using (DialogVisitMemoAddEdit dlg = new DialogVisitMemoAddEdit(this.customer_names_table_.Rows[idx], new w.PetRecord()))
          {
             dlg.ShowDialog(this);
          }

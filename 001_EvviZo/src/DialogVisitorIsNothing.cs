@@ -24,9 +24,9 @@ namespace EvviZo
 		private SelectBtn select_btn = SelectBtn.Cancel;
 		private string pet_name;
 
-		private global::w.a app;
-		private global::w.x pl;
-		internal DialogVisitorIsNothing(global::w.a app, global::w.x pl)
+		private global::w.CustomerRecord app;
+		private global::w.PetRecord pl;
+		internal DialogVisitorIsNothing(global::w.CustomerRecord app, global::w.PetRecord pl)
 		{
 			Load += DialogVisitorIsNothing_Load;
 			Shown += DialogVisitorIsNothing_Shown;
@@ -35,7 +35,7 @@ namespace EvviZo
 			this.app = app;
 			this.pl = pl;
 		}
-		internal DialogVisitorIsNothing(global::w.a app, global::w.x pl, string PetName)
+		internal DialogVisitorIsNothing(global::w.CustomerRecord app, global::w.PetRecord pl, string PetName)
 		{
 			Load += DialogVisitorIsNothing_Load;
 			Shown += DialogVisitorIsNothing_Shown;

@@ -33,7 +33,7 @@ namespace EvviZo
         [AccessedThroughProperty("btn_preview_total")]
         private Button _btn_preview_total;
 
-        private List<w.ah> printers;
+        private List<w.SpecSheetData> printers;
 
         private FormPrintSettingSpecSheet specSheetForm;
 
@@ -184,7 +184,7 @@ namespace EvviZo
             }
         }
 
-        internal DialogPrintPreview_MultiSpec(List<w.ah> prts)
+        internal DialogPrintPreview_MultiSpec(List<w.SpecSheetData> prts)
         {
             base.Load += new EventHandler(this.DialogPrintPreview_MultiSpec_Load);
             base.Shown += new EventHandler(this.DialogPrintPreview_MultiSpec_Shown);

@@ -1043,10 +1043,10 @@ namespace EvviZo
             ktz = true;
 
             kua = new DataTable();
-            kub = new global::w.x();
-            kuc = new global::w.a();
-            kud = new List<global::w.x>();
-            kue = new global::w.x();
+            kub = new global::w.PetRecord();
+            kuc = new global::w.CustomerRecord();
+            kud = new List<global::w.PetRecord>();
+            kue = new global::w.PetRecord();
             kuf = default(global::w.ac.DataSet_SpecIns);
             kuh = "";
             kui = new List<FormAccount.AccountDataSet>();
@@ -1089,7 +1089,7 @@ namespace EvviZo
             kvs = 850d;
             kvt = 1;
 
-            kvv = new global::w.W();
+            kvv = new global::w.SpecSheetSetting();
             kvw = false;
             kvx = false;
             kvy = 0m;
@@ -1107,7 +1107,7 @@ namespace EvviZo
             kwk = false;
             kwl = "";
             kwm = null;
-            kwn = new List<global::w.ah>();
+            kwn = new List<global::w.SpecSheetData>();
 
             // These three sizes are scaled the same way as the other layout values.
             kwo = checked((int)Math.Round((double)(10f * MDIParentStart.APPSIZE)));

@@ -554,7 +554,7 @@ namespace EvviZo
 			bool r = false;
 
 			int num = 0;
-			foreach (w.ah x in kwn)
+			foreach (w.SpecSheetData x in kwn)
 			{
 				if (x.sow == true && x.sor == decimal.Zero)
 				{
@@ -635,7 +635,7 @@ namespace EvviZo
 		/// </summary>
 		/// <param name="report">???</param>
 		/// <param name="account">???</param>
-		private void a(C1.C1Report.C1Report report, w.ah account)
+		private void a(C1.C1Report.C1Report report, w.SpecSheetData account)
 		{
 			Color RedColor = global::w.ag.xja();
 			C1.C1Report.FieldCollection tmp = report.Fields;
@@ -700,7 +700,7 @@ namespace EvviZo
 		/// </summary>
 		/// <param name="report">?????</param>
 		/// <param name="account">???</param>
-		private void a(ref C1.C1Report.C1Report report, w.ah account)
+		private void a(ref C1.C1Report.C1Report report, w.SpecSheetData account)
 		{
 			Color RedColor = global::w.ag.xja();
 			C1.C1Report.FieldCollection tmp = report.Fields;

@@ -18,7 +18,7 @@ namespace EvviZo
     {
         #region メソッド
 
-        private void SetAmountFields(ref C1Report report, w.ah account)
+        private void SetAmountFields(ref C1Report report, w.SpecSheetData account)
         {
             Color highlight = ag.xja();
             C1.C1Report.FieldCollection fields = report.Fields;
@@ -225,7 +225,7 @@ namespace EvviZo
             bool result;
             try
             {
-                w.W setting = wlu();
+                w.SpecSheetSetting setting = wlu();
                 if (setting == null)
                 {
                     result = false;
@@ -557,7 +557,7 @@ namespace EvviZo
             return result;
         }
 
-        private string GetPrintParameters(int number, w.ah account)
+        private string GetPrintParameters(int number, w.SpecSheetData account)
         {
             string result = "";
             try

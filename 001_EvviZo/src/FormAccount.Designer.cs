@@ -572,10 +572,10 @@ namespace EvviZo
 		private readonly int ColPrice;
 		private bool _isChanged;
 		private global::System.Data.DataTable _dtContents;
-		private global::w.x _currentSpec;
-		private global::w.a _customer;
-		private global::System.Collections.Generic.List<global::w.x> _specList;
-		private global::w.x _editingSpec;
+		private global::w.PetRecord _currentSpec;
+		private global::w.CustomerRecord _customer;
+		private global::System.Collections.Generic.List<global::w.PetRecord> _specList;
+		private global::w.PetRecord _editingSpec;
 		private global::w.ac.DataSet_SpecIns _specIns;
 		private global::w.ac.InsuranceType _insuranceType;
 		private string _insuranceName;

@@ -587,7 +587,7 @@ namespace EvviZo
 		}
 
 		// .8.Designer.cs:230
-		private global::w.W wlu()
+		private global::w.SpecSheetSetting wlu()
 		{
 			throw new NotSupportedException("FormAccount.wlu");
 		}

@@ -202,10 +202,10 @@ namespace EvviZo
 		private int kty;
 		private bool ktz { get { return _isChanged; } set { _isChanged = value; } }
 		private global::System.Data.DataTable kua { get { return _dtContents; } set { _dtContents = value; } }
-		private global::w.x kub { get { return _currentSpec; } set { _currentSpec = value; } }
-		private global::w.a kuc { get { return _customer; } set { _customer = value; } }
-		private global::System.Collections.Generic.List<global::w.x> kud { get { return _specList; } set { _specList = value; } }
-		private global::w.x kue { get { return _editingSpec; } set { _editingSpec = value; } }
+		private global::w.PetRecord kub { get { return _currentSpec; } set { _currentSpec = value; } }
+		private global::w.CustomerRecord kuc { get { return _customer; } set { _customer = value; } }
+		private global::System.Collections.Generic.List<global::w.PetRecord> kud { get { return _specList; } set { _specList = value; } }
+		private global::w.PetRecord kue { get { return _editingSpec; } set { _editingSpec = value; } }
 		private global::w.ac.DataSet_SpecIns kuf;
 		private string kuh { get { return _insuranceName; } set { _insuranceName = value; } }
 		private global::System.Collections.Generic.List<FormAccount.AccountDataSet> kui { get { return _accountDataList; } set { _accountDataList = value; } }
@@ -244,7 +244,7 @@ namespace EvviZo
 		private double kvr { get { return _scrollRatio; } set { _scrollRatio = value; } }
 		private double kvs { get { return _scrollPos; } set { _scrollPos = value; } }
 		private int kvt { get { return _scrollMax; } set { _scrollMax = value; } }
-		private global::w.W kvv;
+		private global::w.SpecSheetSetting kvv;
 		private bool kvw { get { return _isSubDisplayEnabled; } set { _isSubDisplayEnabled = value; } }
 		private bool kvx { get { return _isCalcMode; } set { _isCalcMode = value; } }
 		private decimal kvy { get { return _receiveAmount; } set { _receiveAmount = value; } }
@@ -262,7 +262,7 @@ namespace EvviZo
 		private bool kwk { get { return _isUserFlag2; } set { _isUserFlag2 = value; } }
 		private string kwl { get { return _tabooText; } set { _tabooText = value; } }
 		private global::System.Data.DataTable kwm { get { return _dtMultiSpec; } set { _dtMultiSpec = value; } }
-		private global::System.Collections.Generic.List<global::w.ah> kwn;
+		private global::System.Collections.Generic.List<global::w.SpecSheetData> kwn;
 		private int kwo;
 		private int kwp;
 		private int kwq;

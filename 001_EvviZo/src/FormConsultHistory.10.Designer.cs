@@ -503,7 +503,7 @@ namespace EvviZo
 
 		private void ItemPanel_Paint(object sender, System.Windows.Forms.PaintEventArgs e)
 		{
-			foreach (w.h item in mww)
+			foreach (w.OverlayItem item in mww)
 			{
 				item.wv();
 			}
@@ -512,7 +512,7 @@ namespace EvviZo
 
 		private void RefreshItems()
 		{
-			foreach (w.h item in mww)
+			foreach (w.OverlayItem item in mww)
 			{
 				item.bH();
 			}
@@ -568,7 +568,7 @@ namespace EvviZo
 			{
 				if (mta.abe.Count > 0)
 				{
-					w.w lastImage = mta.abe[mta.abe.Count - 1];
+					w.FaceImage lastImage = mta.abe[mta.abe.Count - 1];
 					if (System.IO.File.Exists(w.ac.PATH_DATA_IMAGE_DIR + (string)Str.aaqs() + Conversions.ToString(lastImage.a) +
 											  (string)Str.aaqr()))
 					{

@@ -486,7 +486,7 @@ namespace EvviZo
 			wq(vital, date);
 		}
 
-		private void UpdateLastVisit(string date, ref w.a customer)
+		private void UpdateLastVisit(string date, ref w.CustomerRecord customer)
 		{
 			if (!(Operators.CompareString(customer.s, "", false) == 0 || (DateTime.Compare(Conversions.ToDate(date), DateAndTime.Today) < 0 && DateTime.Compare(Conversions.ToDate(customer.s), Conversions.ToDate(date)) < 0)))
 			{

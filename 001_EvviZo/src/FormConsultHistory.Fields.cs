@@ -3,7 +3,7 @@ namespace EvviZo
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
 		private FormHidingEventHandler mue;
-		internal w.x mta;
+		internal w.PetRecord mta;
 		private string mxj;
 		private System.Data.DataTable mya;
 		private string mxl;
@@ -13,7 +13,7 @@ namespace EvviZo
 		private string mxk;
 		private string mwu;
 		private string mxi;
-		private w.a msz;
+		private w.CustomerRecord msz;
 		private static int mss;
 		private System.Data.DataTable mzl;
 		private System.Windows.Forms.ContextMenuStrip mzz;
@@ -21,7 +21,7 @@ namespace EvviZo
 		private bool muo;
 		// .11.cs reads the pet (mta), the clinic (msz), the vaccines (mup) and rabies records (mvc) and their
 		// chosen ids (mut, mvh) under these names.
-		private w.x CurrentKarte { get { return mta; } }
+		private w.PetRecord CurrentKarte { get { return mta; } }
 		private System.Windows.Forms.ContextMenuStrip mxb;
 		private System.Data.DataTable muu = new System.Data.DataTable();
 		private System.Data.DataTable mvc = new System.Data.DataTable();
@@ -64,7 +64,7 @@ namespace EvviZo
 		private System.Data.DataTable mvi;
 		private System.Windows.Forms.Timer mzw;
 		private System.Windows.Forms.Timer mzx;
-		private w.h muh;
+		private w.OverlayItem muh;
 		private System.Data.DataTable myi;
 		private System.Data.DataTable myh;
 		private System.Data.DataTable mvz;
@@ -90,7 +90,7 @@ namespace EvviZo
 		private System.Data.DataTable nab;
 		private static int muf;
 		private string mxp;
-		private System.Collections.Generic.List<w.h> mww;
+		private System.Collections.Generic.List<w.OverlayItem> mww;
 		private System.Collections.Generic.List<int> mut = new System.Collections.Generic.List<int>();
 		private int muz;
 		private int mvh;
@@ -124,7 +124,7 @@ namespace EvviZo
 		private string myx;
 		private int mvl;
 		private System.Collections.Generic.List<C1.Win.C1FlexGrid.CheckEnum> mwf;
-		internal w.a Settings { get { return msz; } }
+		internal w.CustomerRecord Settings { get { return msz; } }
 		// The drawing pieces (.17.Designer.cs) read the karte's templates (mzl) and the day's tables
 		// under these names: the SOAP (myl, read by a), the medical record (mym, wq), the comments
 		// (mwv), the other exams (myo, nak) and the treatment (myp, x); the SOAP's and the comment's

@@ -656,7 +656,7 @@ namespace EvviZo
 		}
 
 		// .18.Designer.cs:552
-		private void LockCheckAnotherLock(string p0, ref w.a p1)
+		private void LockCheckAnotherLock(string p0, ref w.CustomerRecord p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.LockCheckAnotherLock");
 		}

@@ -151,7 +151,7 @@ namespace EvviZo
         /// Rows are appended to faceImage.abe; the list is never cleared here, so calling this
         /// twice for the same key adds the rows twice.
         /// </summary>
-        private void LoadFaceImageRows(ref w.x faceImage)
+        private void LoadFaceImageRows(ref w.PetRecord faceImage)
         {
             try
             {
@@ -170,7 +170,7 @@ namespace EvviZo
                     DataRow dataRow = array[i];
                     // Three of these fields are converted to integers with no DBNull check; a
                     // failure stops the loop, and rows added before it stay in the list.
-                    w.w imageRow = new w.w
+                    w.FaceImage imageRow = new w.FaceImage
                     {
                         a = Conversions.ToInteger(dataRow[(string)kk.aaqq()]),
                         mx = Conversions.ToInteger(dataRow[(string)kk.yha()]),

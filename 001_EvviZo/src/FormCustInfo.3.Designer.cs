@@ -11,7 +11,7 @@ namespace EvviZo
 {
     public partial class FormCustInfo : Form
     {
-        private bool MovePetsToCustomer(w.a sourceCustomer, string newCustNo, List<w.x> pets, bool removeImages)
+        private bool MovePetsToCustomer(w.CustomerRecord sourceCustomer, string newCustNo, List<w.PetRecord> pets, bool removeImages)
         {
             string updatedAt = DateAndTime.Now.ToString((string)global::g.kk.zfl());
             int sourceCustId = sourceCustomer.w;
@@ -19,7 +19,7 @@ namespace EvviZo
             var oldPetCodes = new Dictionary<int, string>();
             for (int i = 0; i < pets.Count; i++)
             {
-                w.x pet = pets[i];
+                w.PetRecord pet = pets[i];
                 oldPetCodes.Add(pet.w, pet.aao);
                 pet.aan = newCustNo;
                 pet.aao = newCustNo + (string)global::g.kk.yif() + pet.aao.Split('-')[1];
@@ -29,7 +29,7 @@ namespace EvviZo
             var imageFiles = new List<string>();
             if (removeImages)
             {
-                foreach (w.x pet in pets)
+                foreach (w.PetRecord pet in pets)
                 {
                     using (var adapter = new SqlDataAdapter((string)global::g.kk.ambv() + global::w.ac.TBL_IMAGES + (string)global::g.kk.ypz() + Conversions.ToString(pet.w), global::w.ac.Q))
                     {
@@ -60,7 +60,7 @@ namespace EvviZo
                     command.CommandText = string.Format((string)global::g.kk.ambx(), global::w.ac.TBL_CUSTDATA, custNoLiteral, updatedAt, sourceCustId);
                     command.ExecuteNonQuery();
 
-                    foreach (w.x pet in pets)
+                    foreach (w.PetRecord pet in pets)
                     {
                         int petId = pet.w;
                         string petCode = EscapeSqlLiteral(pet.aao);
@@ -146,9 +146,9 @@ namespace EvviZo
 
             if (removeImages && result)
             {
-                foreach (w.x pet in pets)
+                foreach (w.PetRecord pet in pets)
                 {
-                    foreach (w.w image in pet.abe)
+                    foreach (w.FaceImage image in pet.abe)
                     {
                         if (image == null)
                         {

@@ -490,7 +490,7 @@ namespace EvviZo
         }
 
 
-        private void ApplyParsedInfo(w.a target, w.x options)
+        private void ApplyParsedInfo(w.CustomerRecord target, w.PetRecord options)
         {
             var info = "";
             var proname = "";

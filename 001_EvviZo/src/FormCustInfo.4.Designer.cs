@@ -28,7 +28,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペット情報をデータベースに登録する。 </summary>
-        private bool InsertPetData(w.x fe_cust_split)
+        private bool InsertPetData(w.PetRecord fe_cust_split)
         {
             bool functionReturnValue = false;
 
@@ -240,7 +240,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペット情報の変更を、データベースに反映する。 </summary>
-        private bool UpdatePetData(w.x fe_cust_split)
+        private bool UpdatePetData(w.PetRecord fe_cust_split)
         {
             bool functionReturnValue = false;
 
@@ -288,7 +288,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペットの情報をデータベースに登録する。 </summary>
-        private void InsertSpecData(w.x fe_cust_split)
+        private void InsertSpecData(w.PetRecord fe_cust_split)
         {
             try
             {
@@ -335,8 +335,8 @@ namespace EvviZo
             bool is_only_1_pet = nqv.Count == 1;
 
             // 現在表示している顧客の情報
-            w.a fm_cust_current = nqt.mw();
-            w.x fe_pet_selected = nqu.Clone();
+            w.CustomerRecord fm_cust_current = nqt.mw();
+            w.PetRecord fe_pet_selected = nqu.Clone();
 
             // - - - - - - - - - - - - - - - - - -
 
@@ -374,7 +374,7 @@ namespace EvviZo
                 AddCustNo(customer_no_splitdest);
 
                 // ・　共通
-                w.a fm_cust_split = new w.a();
+                w.CustomerRecord fm_cust_split = new w.CustomerRecord();
                 fm_cust_split.mf = customer_no_splitdest;  // 顧客番号
                 fm_cust_split.w = GetCustomerId(customer_no_splitdest); // 顧客ID
 
@@ -475,7 +475,7 @@ namespace EvviZo
                 // 移動または分割
                 else
                 {
-                    this.a(fm_cust_current, new List<w.x>());
+                    this.a(fm_cust_current, new List<w.PetRecord>());
 
                     global::w.EtcFunction.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
                 }
@@ -506,7 +506,7 @@ namespace EvviZo
         }
 
 
-        private bool ConfirmExcludedPet(w.x fe_exclude)
+        private bool ConfirmExcludedPet(w.PetRecord fe_exclude)
         {
             bool functionReturnValue = true;
 
@@ -597,7 +597,7 @@ namespace EvviZo
         ///     お客様番号変更チェック。 </summary>
         /// <param name="fm_cust">
         ///     顧客情報型。 </param>
-        private bool IsCustomerNoUnchanged(w.a fm_cust)
+        private bool IsCustomerNoUnchanged(w.CustomerRecord fm_cust)
         {
             bool functionReturnValue = false;
 
@@ -636,7 +636,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペットの登録値が変更されていないかをチェック。 </summary>
-        private bool IsPetValueUnchanged(w.x fe_pet)
+        private bool IsPetValueUnchanged(w.PetRecord fe_pet)
         {
             bool functionReturnValue = false;
 
@@ -854,7 +854,7 @@ namespace EvviZo
 
                 System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
                 int int_No;
-                w.w fe_face;
+                w.FaceImage fe_face;
                 try
                 {
                     System.Data.SqlClient.SqlCommand cm = new System.Data.SqlClient.SqlCommand(sb.ToString(), cn);
@@ -866,7 +866,7 @@ namespace EvviZo
                     int_No = Conversions.ToInteger(cm.ExecuteScalar());
 
                     // 画像管理モジュールの更新
-                    fe_face = new w.w();
+                    fe_face = new w.FaceImage();
                     fe_face.a = int_No;
                     fe_face.mz = int_ctn;
                     fe_face.my = nqu.aao;

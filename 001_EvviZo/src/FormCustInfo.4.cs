@@ -241,7 +241,7 @@ namespace EvviZo
                     if (nqu.abe.Count > 0)
                     {
                         //最後の1件を表示させるようにする
-                        w.w item = nqu.abe[checked(nqu.abe.Count - 1)];
+                        w.FaceImage item = nqu.abe[checked(nqu.abe.Count - 1)];
                         // The file name is built from the item's key between a fixed prefix and
                         // suffix. A missing file hides the field instead of throwing.
                         string ImagePath = Path.GetFullPath(w.ac.PATH_DATA_IMAGE_DIR+(string)g.kk.aaqs() + Conversions.ToString(item.a) + (string)g.kk.aaqr());

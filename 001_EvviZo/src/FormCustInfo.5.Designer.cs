@@ -57,13 +57,13 @@ namespace EvviZo
                     sql.Append((string)kk.yyi());
                     SqlConnection connection = new SqlConnection(global::w.ac.Q);
                     SqlCommand command;
-                    global::w.w faceImage;
+                    global::w.FaceImage faceImage;
                     try
                     {
                         command = new SqlCommand(sql.ToString(), connection);
                         connection.Open();
                         newId = Conversions.ToInteger(command.ExecuteScalar());
-                        faceImage = new global::w.w();
+                        faceImage = new global::w.FaceImage();
                         faceImage.a = newId;
                         faceImage.mz = sequence;
                         faceImage.my = this.nqu.aao;
@@ -407,8 +407,8 @@ namespace EvviZo
                 if (row != null && row[(string)kk.yiw()] != null)
                 {
                     string code = Conversions.ToString(grid[grid.Row, grid.Cols[(string)kk.yiw()].Index]);
-                    global::w.x found = null;
-                    foreach (global::w.x current in this.nqv)
+                    global::w.PetRecord found = null;
+                    foreach (global::w.PetRecord current in this.nqv)
                     {
                         if (Operators.CompareString(current.aao, code, false) == 0)
                         {

@@ -12,7 +12,7 @@ namespace EvviZo
 {
     public partial class FormCustInfo : System.Windows.Forms.Form
     {
-        private void WriteRewriteCard(global::w.a cardData, global::w.x customer, string reserveDate, string reserveTime, string reserveNote)
+        private void WriteRewriteCard(global::w.CustomerRecord cardData, global::w.PetRecord customer, string reserveDate, string reserveTime, string reserveNote)
         {
             System.Collections.IEnumerator rows = default;
             short deviceType = default;
@@ -152,8 +152,8 @@ namespace EvviZo
             else
             {
                 Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                global::w.v.sBln_RWInitFlag = false;
-                global::w.v.sBln_RWCancel = false;
+                global::w.RewriteCard.sBln_RWInitFlag = false;
+                global::w.RewriteCard.sBln_RWCancel = false;
                 global::w.ag.xju();
                 switch (deviceKind - 1)
                 {
@@ -192,11 +192,11 @@ namespace EvviZo
                         }
                 }
 
-                initResult = global::w.v.setInitReWriteABS(deviceType);
+                initResult = global::w.RewriteCard.setInitReWriteABS(deviceType);
                 Cursor = System.Windows.Forms.Cursors.Default;
             }
 
-            if (global::w.v.sBln_RWInitFlag)
+            if (global::w.RewriteCard.sBln_RWInitFlag)
             {
                 DialogRewriteRW rewriteDialog;
                 if (Operators.CompareString(nextReserve, "", false) == 0)
@@ -224,7 +224,7 @@ namespace EvviZo
             }
         }
 
-        private string GetNextReserveInfo(string target, global::w.x customer)
+        private string GetNextReserveInfo(string target, global::w.PetRecord customer)
         {
             string result = "";
             int petIndex;
@@ -423,7 +423,7 @@ namespace EvviZo
             }
         }
 
-        internal void HandleNotice(global::w.W notice)
+        internal void HandleNotice(global::w.SpecSheetSetting notice)
         {
         }
 

@@ -47,7 +47,7 @@ namespace EvviZo
                     this.nta = dtnpd.Copy();
                     foreach (DataRow row in dtnpd.Select((string)kk.adtv() + custId + (string)kk.ydw()))
                     {
-                        global::w.x pet = new global::w.x();
+                        global::w.PetRecord pet = new global::w.PetRecord();
                         pet.w = Conversions.ToInteger(row[(string)kk.yha()]);
                         pet.aam = Conversions.ToInteger((row[(string)kk.abrv()] is DBNull) ? "" : row[(string)kk.abrv()].ToString());
                         pet.aan = (row[(string)kk.aauf()] is DBNull) ? "" : row[(string)kk.aauf()].ToString();

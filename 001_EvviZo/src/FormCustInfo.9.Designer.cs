@@ -155,7 +155,7 @@ namespace EvviZo
 				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 		}
-		private void UpdateCustomerReferences(w.a customer)
+		private void UpdateCustomerReferences(w.CustomerRecord customer)
 		{
 			try {
 				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
@@ -204,7 +204,7 @@ namespace EvviZo
 				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 		}
-		private void UpdatePetReferences(w.x pet)
+		private void UpdatePetReferences(w.PetRecord pet)
 		{
 			try {
 				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
@@ -255,7 +255,7 @@ namespace EvviZo
 				Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 			}
 		}
-		private string BuildCustomerUpdateSql(w.a customer)
+		private string BuildCustomerUpdateSql(w.CustomerRecord customer)
 		{
 			System.Text.StringBuilder sql = new System.Text.StringBuilder();
 			try {
@@ -315,7 +315,7 @@ namespace EvviZo
 			}
 			return sql.ToString();
 		}
-		private string BuildPetUpdateSql(w.x pet)
+		private string BuildPetUpdateSql(w.PetRecord pet)
 		{
 			System.Text.StringBuilder sql = new System.Text.StringBuilder();
 			int custNo;

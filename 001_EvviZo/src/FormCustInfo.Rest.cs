@@ -115,9 +115,9 @@ namespace EvviZo
 		private ToolTip nsw;
 
 		// The customer shown, its pets and the selected pet.
-		private w.a nqt = new w.a();
-		private List<w.x> nqv = new List<w.x>();
-		private w.x nqu = new w.x();
+		private w.CustomerRecord nqt = new w.CustomerRecord();
+		private List<w.PetRecord> nqv = new List<w.PetRecord>();
+		private w.PetRecord nqu = new w.PetRecord();
 
 		// Grid styles of non-zero amounts in the spec and sales grids.
 		private string nqj = "AmountSpec";
@@ -152,7 +152,7 @@ namespace EvviZo
 
 		// The spec sheet print setting and its name.
 		private string nry = "";
-		private w.W nrz = new w.W();
+		private w.SpecSheetSetting nrz = new w.SpecSheetSetting();
 
 		// Spec sheet amounts (set before the report fields are filled).
 		private DataTable nsa = new DataTable();
@@ -2184,7 +2184,7 @@ namespace EvviZo
 			nqv.Clear();
 			ntf(customer_no, DispDeadCheckBox.Checked);
 			PetListGrid.Rows.Count = PetListGrid.Rows.Fixed;
-			foreach (w.x pet in nqv)
+			foreach (w.PetRecord pet in nqv)
 			{
 				int row = PetListGrid.Rows.Count;
 				PetListGrid.Rows.Count = row + 1;
@@ -2199,7 +2199,7 @@ namespace EvviZo
 			}
 			else
 			{
-				nqu = new w.x();
+				nqu = new w.PetRecord();
 			}
 		}
 
@@ -2223,9 +2223,9 @@ namespace EvviZo
 		// 顧客の表示を空にする
 		private void mLblSearchCusts_Click_1()
 		{
-			nqt = new w.a();
+			nqt = new w.CustomerRecord();
 			nqv.Clear();
-			nqu = new w.x();
+			nqu = new w.PetRecord();
 			PetListGrid.Rows.Count = PetListGrid.Rows.Fixed;
 			CustomerNoLabel.Text = "";
 			CustNameLabel.Text = "";
@@ -2303,7 +2303,7 @@ namespace EvviZo
 		}
 
 		// 顧客の最新状態の確認：データベースの行が表示したときから変わっていなければ true
-		private bool CheckCustsIfNotExistsDB(w.a cs)
+		private bool CheckCustsIfNotExistsDB(w.CustomerRecord cs)
 		{
 			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
 			{
@@ -2320,7 +2320,7 @@ namespace EvviZo
 			}
 		}
 
-		private string MakeCmdUpdateCustsInfo(w.a ds)
+		private string MakeCmdUpdateCustsInfo(w.CustomerRecord ds)
 		{
 			return BuildCustomerUpdateSql(ds);
 		}
@@ -2332,13 +2332,13 @@ namespace EvviZo
 		}
 
 		// 顧客の変更を関連テーブル（ペット・画像・会計）に反映する
-		private void UpdateCustRelatedTables(w.a cs)
+		private void UpdateCustRelatedTables(w.CustomerRecord cs)
 		{
 			UpdateCustomerReferences(cs);
 		}
 
 		// 明細書の出力ファイル名（顧客番号と名前）
-		private void SetReportFileName(w.a cs)
+		private void SetReportFileName(w.CustomerRecord cs)
 		{
 			nrw = cs.mf + "_" + cs.x + cs.mh;
 		}
@@ -2393,7 +2393,7 @@ namespace EvviZo
 		}
 
 		// 顧客の除外：ペットごと除外して、前の顧客を表示する
-		private void ReloadCustsAfterPetExclude(w.a cs, List<w.x> p)
+		private void ReloadCustsAfterPetExclude(w.CustomerRecord cs, List<w.PetRecord> p)
 		{
 			this.a(cs, p);
 			if (global::w.EtcFunction.IsCustEmpty())
@@ -2409,10 +2409,10 @@ namespace EvviZo
 			SetPetsDetail(recent);
 		}
 
-		private void a(w.a cs, List<w.x> p)
+		private void a(w.CustomerRecord cs, List<w.PetRecord> p)
 		{
 			List<int> monitored = new List<int>();
-			foreach (w.x pet in p)
+			foreach (w.PetRecord pet in p)
 			{
 				monitored.AddRange(db_Monitored(pet.w));
 			}
@@ -2420,7 +2420,7 @@ namespace EvviZo
 		}
 
 		// 顧客の移行：ペットを移行先の顧客番号に移して、移行先を表示する
-		private void ReloadCustAfterPetMove(w.a cs, string newCustNo, List<w.x> p, bool removeImages)
+		private void ReloadCustAfterPetMove(w.CustomerRecord cs, string newCustNo, List<w.PetRecord> p, bool removeImages)
 		{
 			if (MovePetsToCustomer(cs, newCustNo, p, removeImages))
 			{
@@ -2431,9 +2431,9 @@ namespace EvviZo
 		}
 
 		// ペットを別の顧客に移す
-		private bool a(w.x pet, int customerId, string customerName, string karteNo)
+		private bool a(w.PetRecord pet, int customerId, string customerName, string karteNo)
 		{
-			w.x moved = pet.Clone();
+			w.PetRecord moved = pet.Clone();
 			moved.aam = customerId;
 			moved.aan = karteNo.Split('-')[0];
 			moved.aao = karteNo;
@@ -2442,7 +2442,7 @@ namespace EvviZo
 		}
 
 		// 登録した分割先の顧客のIDを読む
-		private void a(w.a cs)
+		private void a(w.CustomerRecord cs)
 		{
 			cs.w = GetCustomerId(cs.mf);
 		}
@@ -2462,7 +2462,7 @@ namespace EvviZo
 		}
 
 		// 外部ソフトの情報ファイルの内容
-		private string a(string path, w.x pet)
+		private string a(string path, w.PetRecord pet)
 		{
 			if (string.IsNullOrEmpty(path) || !File.Exists(path))
 			{
@@ -2472,19 +2472,19 @@ namespace EvviZo
 		}
 
 		// 外部ソフトの情報をペットの備考へ
-		private void a(w.a target, w.x options, string info, string proname, string slipno)
+		private void a(w.CustomerRecord target, w.PetRecord options, string info, string proname, string slipno)
 		{
 			options.U = Strings.Trim(info + " " + proname + " " + slipno);
 		}
 
 		// ペット一覧を読み直したペットの顔写真
-		private void a(ref w.x pet)
+		private void a(ref w.PetRecord pet)
 		{
 			LoadFaceImageRows(ref pet);
 		}
 
 		// 明細書の印刷設定を使う
-		private void a(w.W setting)
+		private void a(w.SpecSheetSetting setting)
 		{
 			nrz = setting;
 		}
@@ -2823,7 +2823,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			w.w image = nqu.abe[Math.Max(0, Math.Min(nqu.abe.Count - 1, (int)FaceImagePanel.Tag))];
+			w.FaceImage image = nqu.abe[Math.Max(0, Math.Min(nqu.abe.Count - 1, (int)FaceImagePanel.Tag))];
 			string path = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.a) + (string)global::g.kk.aaqr());
 			if (File.Exists(path))
 			{
@@ -2844,7 +2844,7 @@ namespace EvviZo
 				return;
 			}
 			int index = Math.Max(0, Math.Min(nqu.abe.Count - 1, (int)FaceImagePanel.Tag));
-			w.w image = nqu.abe[index];
+			w.FaceImage image = nqu.abe[index];
 			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
 			{
 				SqlCommand command = new SqlCommand("DELETE FROM " + global::w.ac.TBL_FACEIMAGE + " WHERE " + global::g.kk.aaqq() + " = @id", connection);

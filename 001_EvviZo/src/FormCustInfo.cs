@@ -385,7 +385,7 @@ namespace EvviZo
 			}
 		}
 
-		private bool UpdateCustsInfo(w.a ds)
+		private bool UpdateCustsInfo(w.CustomerRecord ds)
 		{
 			bool result = false;
 			checked
@@ -453,7 +453,7 @@ namespace EvviZo
 			}
 		}
 
-		private void UpdateSpecTable(w.a cs)
+		private void UpdateSpecTable(w.CustomerRecord cs)
 		{
 			SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
 			try
@@ -537,7 +537,7 @@ namespace EvviZo
 			}
 		}
 
-		private void SetPetsDetail(w.a cs, List<w.x> p)
+		private void SetPetsDetail(w.CustomerRecord cs, List<w.PetRecord> p)
 		{
 		}
 
@@ -573,7 +573,7 @@ namespace EvviZo
 			return list;
 		}
 
-		private bool SaveAsTypeA(w.a cs, List<w.x> p, List<int> p_pet_monitored)
+		private bool SaveAsTypeA(w.CustomerRecord cs, List<w.PetRecord> p, List<int> p_pet_monitored)
 		{
 			Dictionary<int, string[]> dictionary = new Dictionary<int, string[]>();
 			bool result;
@@ -677,7 +677,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private string MakeCmdUpdateSpecsInserts(List<w.x> p, string update_time)
+		private string MakeCmdUpdateSpecsInserts(List<w.PetRecord> p, string update_time)
 		{
 			string result;
 			if (p.Count == 0)
@@ -687,7 +687,7 @@ namespace EvviZo
 			else
 			{
 				StringBuilder stringBuilder = new StringBuilder();
-				foreach (w.x current in p)
+				foreach (w.PetRecord current in p)
 				{
 					int aam = current.aam;
 					int pet_w = current.w;

@@ -13,7 +13,7 @@ namespace EvviZo
 {
 	public partial class FormCustInfo : Form
 	{
-		private void SetSpecSheetFields(ref C1.C1Report.C1Report report, global::w.W setting)
+		private void SetSpecSheetFields(ref C1.C1Report.C1Report report, global::w.SpecSheetSetting setting)
 		{
 			C1.C1Report.FieldCollection fields = report.Fields;
 			string titleText = "";

@@ -2130,8 +2130,8 @@ namespace EvviZo
 		private List<string> ky_another_formats;
 		private string StrRepDirector;
 		internal bool CanDelete;
-		private w.a DrCustomer;
-		private w.x DrPet;
+		private w.CustomerRecord DrCustomer;
+		private w.PetRecord DrPet;
 		private bool flg_dukan;
 		internal bool flg_fk;
 		internal bool flg_vaccinated;
@@ -2171,7 +2171,7 @@ namespace EvviZo
 		/// Used when the caller passes the representative, deputy and flag directly. The other
 		/// constructor reads them from a card row instead.
 		/// </summary>
-		internal FormPrintSettingCertificate(int job_title, string strDir, string instrRepDr, bool flg_injection_no, w.a customer, w.x pet)
+		internal FormPrintSettingCertificate(int job_title, string strDir, string instrRepDr, bool flg_injection_no, w.CustomerRecord customer, w.PetRecord pet)
 		{
 			// The handlers are attached before InitializeComponent, so they are in place before
 			// the form can load or show.
@@ -2223,7 +2223,7 @@ namespace EvviZo
 		/// Builds the same state as the other constructor, but takes the deputy, representative and
 		/// flags from the columns of dr_card.
 		/// </summary>
-		internal FormPrintSettingCertificate(int job_title, w.a customer, w.x pet, DataRow dr_card)
+		internal FormPrintSettingCertificate(int job_title, w.CustomerRecord customer, w.PetRecord pet, DataRow dr_card)
 		{
 			Load += FormPrintSettingCertificate_Load;
 			Shown += FormPrintSettingCertificate_Shown;

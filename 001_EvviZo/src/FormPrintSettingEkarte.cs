@@ -18,7 +18,7 @@ namespace EvviZo
 {
     public partial class FormPrintSettingEkarte : Form
     {
-        internal FormPrintSettingEkarte(global::w.a sender, global::w.x f, DataRow[] Sel_Rows, string NewFormFlg, string regnum)
+        internal FormPrintSettingEkarte(global::w.CustomerRecord sender, global::w.PetRecord f, DataRow[] Sel_Rows, string NewFormFlg, string regnum)
         {
             Load += new EventHandler(N4);
             Shown += new EventHandler(Ni);
@@ -377,8 +377,8 @@ namespace EvviZo
         {
         }
 
-        private global::w.a m_sender;
-        private global::w.x m_form;
+        private global::w.CustomerRecord m_sender;
+        private global::w.PetRecord m_form;
         private DataRow[] m_sel_rows;
         private string m_new_form_flg;
         private string m_regnum;

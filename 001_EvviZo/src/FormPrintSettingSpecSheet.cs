@@ -13,7 +13,7 @@ using System.Runtime.CompilerServices;
 using System.Text;
 using System.Windows.Forms;
 using C1.Win.C1Input;
-using SpecSheetData = w.ah;
+using SpecSheetData = w.SpecSheetData;
 using VisitRow = System.Data.DataRow;
 
 namespace EvviZo

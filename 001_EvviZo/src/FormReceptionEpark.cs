@@ -1434,7 +1434,7 @@ namespace EvviZo
 			return true;
 		}
 
-		internal void AddVisitorFromCustPet(global::w.a cust, global::w.x pet)
+		internal void AddVisitorFromCustPet(global::w.CustomerRecord cust, global::w.PetRecord pet)
 		{
 			string SQL = "";
 			SQL = SQL + ((string)global::g.kk.zej()) + global::w.ac.TBL_VISITOR;
@@ -2395,7 +2395,7 @@ namespace EvviZo
 			public string cust_name;
 			public string tel;
 			public string pet_name;
-			internal global::w.x pet_data;
+			internal global::w.PetRecord pet_data;
 
 			public VisitorDataSet()
 			{
@@ -2403,7 +2403,7 @@ namespace EvviZo
 				cust_name = "";
 				tel = "";
 				pet_name = "";
-				pet_data = new global::w.x();
+				pet_data = new global::w.PetRecord();
 			}
 		}
 

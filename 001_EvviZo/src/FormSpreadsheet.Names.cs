@@ -83,7 +83,7 @@ public partial class FormSpreadsheet
 	private System.Data.DataTable rcw { get { return table16; } set { table16 = value; } }
 	private System.Data.DataTable rcx { get { return table17; } set { table17 = value; } }
 	private DialogPrintSettingSpreadSheet rcy { get { return _frm_prtsetting; } set { _frm_prtsetting = value; } }
-	private w.W rcz { get { return printWork; } set { printWork = value; } }
+	private w.SpecSheetSetting rcz { get { return printWork; } set { printWork = value; } }
 	private System.Data.DataTable rda { get { return table18; } set { table18 = value; } }
 	private System.Data.DataTable rdb { get { return table19; } set { table19 = value; } }
 	private static string rdc { get { return OutputStartFormat; } }

@@ -827,7 +827,7 @@ public partial class FormSpreadsheet : System.Windows.Forms.Form
 	[System.Runtime.CompilerServices.AccessedThroughProperty("frm_prtsetting")]
 	private DialogPrintSettingSpreadSheet _frm_prtsetting;
 
-	private w.W printWork;
+	private w.SpecSheetSetting printWork;
 
 	private System.Data.DataTable table18;
 

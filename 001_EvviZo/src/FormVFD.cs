@@ -258,7 +258,7 @@ namespace EvviZo
 }
 namespace w
 {
-    internal partial class x
+    internal partial class PetRecord
     {
         internal string F;
         internal int aam;
@@ -318,11 +318,11 @@ namespace w
         internal string p;
         internal string Z;
         internal string I;
-        internal List<w> abe;
+        internal List<FaceImage> abe;
         /// <summary>
         /// Only a subset of string fields start as ""; the rest start null until Clear runs.
         /// </summary>
-        public x()
+        public PetRecord()
         {
             F = "";
             aar = 0;
@@ -331,15 +331,15 @@ namespace w
             p = "";
             Z = "";
             I = "";
-            abe = new List<w>();
+            abe = new List<FaceImage>();
         }
 
         /// <summary>
         /// Shallow copy: the clone shares the same abe list instance with the original.
         /// </summary>
-        internal x Clone()
+        internal PetRecord Clone()
         {
-            x x = (x)MemberwiseClone();
+            PetRecord x = (PetRecord)MemberwiseClone();
             return x;
         }
 

@@ -10,7 +10,7 @@ using System.Windows.Forms;
 using C1.Win.C1Sizer;
 using Microsoft.VisualBasic.CompilerServices;
 using AppConst = global::w.ac;
-using SessionInfo = global::w.a;
+using SessionInfo = global::w.CustomerRecord;
 
 namespace EvviZo
 {

@@ -12,7 +12,7 @@ using System.Windows.Forms;
 using C1.Win.C1Sizer;
 using Microsoft.VisualBasic.CompilerServices;
 using AppConst = global::w.ac;
-using SessionInfo = global::w.a;
+using SessionInfo = global::w.CustomerRecord;
 using MasterData = global::w.ag;
 
 namespace EvviZo

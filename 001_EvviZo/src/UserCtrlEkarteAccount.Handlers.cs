@@ -514,7 +514,7 @@ namespace EvviZo
 
 		// 明細の写し: 明細の行と、明細書のカルテ番号・飼い主・ペット・病名 (ペット保険の欄、空ならアニコム・iPet の欄)
 		// (貼り付けの確認に出す)
-		internal static void CopyDetails(Control owner, C1FlexGrid grid, string karteNo, global::w.a account, string petName, TextBox[] diagnosisBoxes)
+		internal static void CopyDetails(Control owner, C1FlexGrid grid, string karteNo, global::w.CustomerRecord account, string petName, TextBox[] diagnosisBoxes)
 		{
 			_copiedDetails.Clear();
 			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)

@@ -245,8 +245,8 @@ namespace EvviZo
         /// </summary>
         private int _specId = -1;
         private string _karteNo = "";
-        private global::w.a _account;
-        private global::w.x _settings;
+        private global::w.CustomerRecord _account;
+        private global::w.PetRecord _settings;
         private string _extraText = "";
         private DataTable _ryokinTable = new DataTable();
         private DataTable _ryokinCategoryTable = new DataTable();
@@ -2045,7 +2045,7 @@ namespace EvviZo
         /// Builds the billing screen for one spec and karte. A specId of -1 means no stored spec
         /// yet, and the checks below treat that as existing and editable.
         /// </summary>
-        internal UserCtrlEkarteAccount(int specId, string karteNo, global::w.a account, global::w.x settings)
+        internal UserCtrlEkarteAccount(int specId, string karteNo, global::w.CustomerRecord account, global::w.PetRecord settings)
         {
             Load += new EventHandler(UserCtrlEkarteAccount_Load);
             this._lineSeparator = Conversions.ToString('\r');

@@ -16,7 +16,7 @@ namespace EvviZo.Tests.Jobs
 		// The customer dialog as the customer screen opens it to edit its customer.
 		private static Form CustomerEdit()
 		{
-			Type customer = typeof(MDIParentStart).Assembly.GetType("w.a");
+			Type customer = typeof(MDIParentStart).Assembly.GetType("w.CustomerRecord");
 			ConstructorInfo edit = typeof(DialogCustRegisterEdit).GetConstructor(Reflect.Any, null, new[] { customer }, null);
 			return (Form)edit.Invoke(new[] { Activator.CreateInstance(customer, true) });
 		}

@@ -12,9 +12,9 @@ namespace EvviZo.Tests.Jobs
 	// them, up to the settings class (w.ac) where it reads the database, the registry or the layouts.
 	public class ExamAndPrintSettingTests
 	{
-		private static global::w.x Pet(string birthday)
+		private static global::w.PetRecord Pet(string birthday)
 		{
-			global::w.x pet = new global::w.x();
+			global::w.PetRecord pet = new global::w.PetRecord();
 			pet.w = 7;
 			pet.F = birthday;
 			return pet;
@@ -162,7 +162,7 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void KartePrintSettingKeepsThePrinter()
 		{
-			DialogPrintSettingKarte dialog = new DialogPrintSettingKarte(new global::w.a(), Pet("2020/04/10"));
+			DialogPrintSettingKarte dialog = new DialogPrintSettingKarte(new global::w.CustomerRecord(), Pet("2020/04/10"));
 			string before = null, after = null;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
 			{
@@ -185,7 +185,7 @@ namespace EvviZo.Tests.Jobs
 			consults.Columns.Add("day");
 			consults.Columns.Add("diagnosis");
 			System.Data.DataRow[] rows = { consults.Rows.Add("2027/02/10", "外耳炎") };
-			FormPrintSettingEkarte dialog = new FormPrintSettingEkarte(new global::w.a(), Pet("2020/04/10"), rows, "", "");
+			FormPrintSettingEkarte dialog = new FormPrintSettingEkarte(new global::w.CustomerRecord(), Pet("2020/04/10"), rows, "", "");
 			Exception print = null;
 			List<string> lines = null;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>

@@ -14,9 +14,9 @@ namespace EvviZo.Tests.Jobs
 	// from the tables w.ac names, so the jobs that read it stop there.
 	public class KarteAccountTests
 	{
-		private static global::w.x Pet()
+		private static global::w.PetRecord Pet()
 		{
-			return new global::w.x { w = 7 };
+			return new global::w.PetRecord { w = 7 };
 		}
 
 		// A new spec of pet 7, as the karte's spec list opens one.
@@ -171,7 +171,7 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void PaneLoadsAndTakesTheItemListsFees()
 		{
-			global::w.x pet = Pet();
+			global::w.PetRecord pet = Pet();
 			pet.c = "ポチ";
 			UserCtrlEkarteAccount pane = new UserCtrlEkarteAccount(-1, "K-1", null, pet);
 			Form host = new Form();

@@ -17,7 +17,7 @@ namespace EvviZo.Tests.Jobs
 		{
 			MDIParentStart main = Reflect.ShowScreen(Reflect.Mode("MODE_CONSULTHISTORY"));
 			FormConsultHistory karte = main.childFormConsultHistory;
-			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
+			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.PetRecord"), true);
 			Reflect.Set(pet, "w", 7);
 			Reflect.Set(karte, "mta", pet);
 			return karte;

@@ -71,8 +71,8 @@ namespace EvviZo.Tests.Jobs
 		public void TreatmentEntryStopsAtTheSettings()
 		{
 			// The dialog takes its row colours from the settings class (w.ac) as it is made.
-			Type karteType = typeof(MDIParentStart).Assembly.GetType("w.x");
-			ConstructorInfo make = typeof(DialogEkarteTreatAndPs).GetConstructor(Reflect.Any, null, new[] { typeof(int), typeof(string), typeof(MDIParentStart).Assembly.GetType("w.a"), karteType, typeof(int) }, null);
+			Type karteType = typeof(MDIParentStart).Assembly.GetType("w.PetRecord");
+			ConstructorInfo make = typeof(DialogEkarteTreatAndPs).GetConstructor(Reflect.Any, null, new[] { typeof(int), typeof(string), typeof(MDIParentStart).Assembly.GetType("w.CustomerRecord"), karteType, typeof(int) }, null);
 			Exception stop = Assert.ThrowsAny<Exception>(() => make.Invoke(new object[] { -1, "2026/08/01", null, Activator.CreateInstance(karteType, true), 0 }));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}

@@ -124,7 +124,7 @@ namespace EvviZo.Tests.Jobs
 		public static FormConsultHistory OpenPetKarte()
 		{
 			FormConsultHistory karte = ShowScreen(Mode("MODE_CONSULTHISTORY")).childFormConsultHistory;
-			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
+			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.PetRecord"), true);
 			Set(pet, "w", 7);
 			Set(karte, "mta", pet);
 			((Label)Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";

@@ -18,7 +18,7 @@ namespace EvviZo.Tests.Jobs
 
 		private static object Pet()
 		{
-			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.x"), true);
+			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.PetRecord"), true);
 			Reflect.Set(pet, "w", 7);
 			return pet;
 		}
@@ -192,7 +192,7 @@ namespace EvviZo.Tests.Jobs
 		public void RabiesCertificatePreviewsAndPrints()
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();
-			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.a"), true);
+			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.CustomerRecord"), true);
 			Reflect.Set(owner, "x", "山田");
 			Reflect.Set(owner, "mh", "花子");
 			Reflect.Set(karte, "msz", owner);
@@ -227,7 +227,7 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();
 			Reflect.Set(Reflect.Get(karte, "mta"), "F", "不明");
-			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.a"), true);
+			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.CustomerRecord"), true);
 			DataTable card = new DataTable();
 			foreach (string column in new[] { "代診者", "担当者", "担当理由", "予防済" })
 			{

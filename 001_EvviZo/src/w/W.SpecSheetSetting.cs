@@ -8,7 +8,7 @@ namespace w
     /// qda/qdb = print the extra text qdb, qdc = print the date x between g and c, qbo = the name of
     /// the setting.
     /// </summary>
-    internal class W
+    internal class SpecSheetSetting
     {
         internal string qbo = "";
         internal string qcy = "";

@@ -2,7 +2,7 @@ namespace w
 {
     // The customer record the main window keeps for the customer it has open (MDIParentStart.rjk), filled
     // from the customer table by MDIParentStart.wa; the customer screen copies it (mw).
-    internal partial class a
+    internal partial class CustomerRecord
     {
         internal int me;
         internal int w;
@@ -62,9 +62,9 @@ namespace w
         /// <summary>
         /// Copy of this customer.
         /// </summary>
-        internal a mw()
+        internal CustomerRecord mw()
         {
-            return (a)MemberwiseClone();
+            return (CustomerRecord)MemberwiseClone();
         }
     }
 }

@@ -590,7 +590,7 @@ namespace w
         internal virtual Label lbl_msg3_cap { get; [MethodImpl(MethodImplOptions.Synchronized)] set; }
         public ac.DataSet_SpecIns ds_ins;
         public bool is_registered;
-        private x frm_car;
+        private PetRecord frm_car;
         private string min_ins_date_text;
         private string initial_date_text1;
         private string max_ins_date_text;
@@ -652,7 +652,7 @@ namespace w
         /// takes a member row and leaves ds_ins null, so the handlers that use ds_ins need this
         /// one.
         /// </summary>
-        internal ad(ac.DataSet_SpecIns _data, x _frm_car, string _min_ins_date, string _max_ins_date, int _session_limit)
+        internal ad(ac.DataSet_SpecIns _data, PetRecord _frm_car, string _min_ins_date, string _max_ins_date, int _session_limit)
         {
             Load += ad_Load;
             Shown += ad_Shown;

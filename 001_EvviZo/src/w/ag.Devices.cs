@@ -67,14 +67,14 @@ namespace w
         {
             string port = EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_REWRITE, "");
             port = port.ToUpper().Replace("COM", "");
-            v.ComParaRW.Port = Versioned.IsNumeric(port) ? Conversions.ToInteger(port) : 0;
-            v.ComParaRW.Baudrate = 38400;
-            v.ComParaRW.Length = 8;
-            v.ComParaRW.Parity = 1;
-            v.ComParaRW.StopBit = 1;
-            v.ComParaRW.TimeOut = 10000;
-            v.ComParaRW.Retry = 3;
-            v.ComParaRW.ComRetry = 3;
+            RewriteCard.ComParaRW.Port = Versioned.IsNumeric(port) ? Conversions.ToInteger(port) : 0;
+            RewriteCard.ComParaRW.Baudrate = 38400;
+            RewriteCard.ComParaRW.Length = 8;
+            RewriteCard.ComParaRW.Parity = 1;
+            RewriteCard.ComParaRW.StopBit = 1;
+            RewriteCard.ComParaRW.TimeOut = 10000;
+            RewriteCard.ComParaRW.Retry = 3;
+            RewriteCard.ComParaRW.ComRetry = 3;
         }
 
         // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.

@@ -108,7 +108,7 @@ namespace w
         /// Counts the visitor's rows matching today's date condition; any count above zero marks a
         /// revisit, which switches every later query to the recheck-date columns.
         /// </summary>
-        internal static string set_real_value(x x_obj)
+        internal static string set_real_value(PetRecord x_obj)
         {
             int visitor_key = x_obj.w;
             string revisit_field = x_obj.aao;

@@ -86,7 +86,7 @@ namespace w
 		// Text of an ABS1231.DLL return code.
 		internal static object xfx(int code)
 		{
-			return global::w.v.getDecordDLLReturnCode(ref code);
+			return global::w.RewriteCard.getDecordDLLReturnCode(ref code);
 		}
 
 		/// <summary>

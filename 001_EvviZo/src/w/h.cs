@@ -4,7 +4,7 @@ namespace w
     /// An overlay item of the karte screen (FormConsultHistory's muh and the mww list): wv draws it
     /// again, bH releases it. No code creates one.
     /// </summary>
-    internal class h
+    internal class OverlayItem
     {
         internal void wv()
         {

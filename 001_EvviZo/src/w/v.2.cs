@@ -3,7 +3,7 @@ using System;
 
 namespace w
 {
-    internal static partial class v
+    internal static partial class RewriteCard
     {
         internal partial class Impl
         {

@@ -7,7 +7,7 @@ using System.Windows.Forms;
 
 namespace w
 {
-    internal static partial class v
+    internal static partial class RewriteCard
     {
         /// <summary>
         /// Return codes of the ABS1231.DLL calls. Zero is success and every failure is negative.
@@ -314,8 +314,8 @@ namespace w
                 intRetCode = 0;
                 if (sBln_DLLActiveFlag == false)
                 {
-                    intRetCode = CRWInitialize2(global::w.v.ComParaRW.Port, global::w.v.ComParaRW.Baudrate, global::w.v.ComParaRW.Parity,
-                                                global::w.v.ComParaRW.StopBit, global::w.v.ComParaRW.TimeOut);
+                    intRetCode = CRWInitialize2(global::w.RewriteCard.ComParaRW.Port, global::w.RewriteCard.ComParaRW.Baudrate, global::w.RewriteCard.ComParaRW.Parity,
+                                                global::w.RewriteCard.ComParaRW.StopBit, global::w.RewriteCard.ComParaRW.TimeOut);
                 }
 
                 if (intRetCode == 0)
@@ -325,7 +325,7 @@ namespace w
                     // Order matters. The communication retry is set before the first device
                     // command, and print setup and device retry follow only after the status is
                     // clear.
-                    intRetCode = CRWSetCommunicateRetry(global::w.v.ComParaRW.ComRetry);
+                    intRetCode = CRWSetCommunicateRetry(global::w.RewriteCard.ComParaRW.ComRetry);
                     if (intRetCode == 0)
                         intRetCode = CRWLInitialize2(ref bytResponse[1], 0x31, 0x31);
 
@@ -351,7 +351,7 @@ namespace w
                             // Polls the status for as long as RSP1 reports RSP1ZanCard. DoEvents
                             // keeps the form responsive during the wait, but it also lets other UI
                             // handlers run in the middle of the loop.
-                            while (bytResponse[1] == v.RSP1ZanCard)
+                            while (bytResponse[1] == RewriteCard.RSP1ZanCard)
                             {
                                 System.Windows.Forms.Application.DoEvents();
                                 intRetCode = CRWLReadStatus(ref bytResponse[1]);
@@ -398,7 +398,7 @@ namespace w
                                     {
                                         // The checked cast throws OverflowException if
                                         // ComParaRW.Retry is outside 0 to 255.
-                                        intRetCode = CRWLSetRetry(ref bytResponse[1], checked((byte)global::w.v.ComParaRW.Retry));
+                                        intRetCode = CRWLSetRetry(ref bytResponse[1], checked((byte)global::w.RewriteCard.ComParaRW.Retry));
                                         if (intRetCode == 0)
                                         {
                                             if (bytResponse[2] != 0x30 && bytResponse[3] != 0x30)
@@ -471,7 +471,7 @@ namespace w
                     // Polls with CRWLEnq until RSP3 leaves RSP3WaitCard. RSP2 may be OK or
                     // ReadError and RSP3 may be OK or WaitCard; any other pair ends the wait with
                     // an error.
-                    while (bytResponse[3] == v.RSP3WaitCard)
+                    while (bytResponse[3] == RewriteCard.RSP3WaitCard)
                     {
                         System.Windows.Forms.Application.DoEvents();
                         // Checked on every pass, so a cancel set during DoEvents takes effect on
@@ -517,8 +517,8 @@ namespace w
                                 blnError = true;
                                 break;
                             }
-                            else if (bytResponse[2] != v.RSP2OK && bytResponse[2] != v.RSP2ReadError ||
-                                     bytResponse[3] != v.RSP3OK && bytResponse[3] != v.RSP3WaitCard)
+                            else if (bytResponse[2] != RewriteCard.RSP2OK && bytResponse[2] != RewriteCard.RSP2ReadError ||
+                                     bytResponse[3] != RewriteCard.RSP3OK && bytResponse[3] != RewriteCard.RSP3WaitCard)
                             {
                                 MessageBox.Show((string)(g.kk.zzk()) +
                                                 getDecordRSP1(ref bytResponse[1]) +
@@ -570,7 +570,7 @@ namespace w
 
                 // Fills WriteData.Data, whose element 1 is where the DLL reads the 69 data bytes
                 // from.
-                global::w.v.getWriteData(ref strWriteText);
+                global::w.RewriteCard.getWriteData(ref strWriteText);
                 intRet = CRWLWriteData2(ref bytRes[1], 0x30, 0x31, 0x30, ref WriteData.Data[1]);
 
                 if (intRet == 0)
@@ -589,8 +589,8 @@ namespace w
                     }
                     else
                     {
-                        v.getPrintData(ref strPrintText);
-                        v.setPrintLineEnabled(ref PrintData);
+                        RewriteCard.getPrintData(ref strPrintText);
+                        RewriteCard.setPrintLineEnabled(ref PrintData);
 
                         bool bBuff;
                         bBuff = false;
@@ -619,7 +619,7 @@ namespace w
                                 if (PrintData[intI - 1].Checkd && PrintData[intI - 1].Enabled && Strings.Len(PrintData[intI - 1].Dat) > 0)
                                 {
                                     short size;
-                                    size = v.getPrintExeData(ref bytData2, ref PrintData[intI - 1]);
+                                    size = RewriteCard.getPrintExeData(ref bytData2, ref PrintData[intI - 1]);
                                     // getPrintExeData returns 0 when the entry is disabled, and
                                     // such an entry is skipped without sending anything.
                                     if (size > 0)
@@ -695,7 +695,7 @@ namespace w
                 intRet = CRWLDischargeCard(ref bytResponse[1]);
                 if (intRet != CRW_SUCCESS)
                 {
-                    Interaction.MsgBox(v.getDecordDLLReturnCode(ref intRet),
+                    Interaction.MsgBox(RewriteCard.getDecordDLLReturnCode(ref intRet),
                              Constants.vbExclamation,
                              (string)(g.kk.zzb()));
                 }
@@ -729,13 +729,13 @@ namespace w
                     bool blnError = false;
                     // Keeps polling with CRWLEnq while RSP1 equals RSP1ZanCard. Any non-'0' RSP2
                     // or RSP3 ends the loop as an error.
-                    while (bytResponse[1] == v.RSP1ZanCard)
+                    while (bytResponse[1] == RewriteCard.RSP1ZanCard)
                     {
                         Application.DoEvents();
                         intRet = CRWLEnq(ref bytResponse[1], ref bytData[1]);
                         if (intRet != 0)
                         {
-                            Interaction.MsgBox(v.getDecordDLLReturnCode(ref intRet),
+                            Interaction.MsgBox(RewriteCard.getDecordDLLReturnCode(ref intRet),
                                                Constants.vbExclamation,
                                                (string)(g.kk.zzb()));
                             blnError = true;

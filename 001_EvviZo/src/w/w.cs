@@ -4,9 +4,9 @@ namespace w
 {
     /// <summary>
     /// One face image of a pet (a row of the face-image table): a = image id, mx = pet id,
-    /// my = karte no, mz = sequence, na = date, nb = time/text. Listed in w.x.abe.
+    /// my = karte no, mz = sequence, na = date, nb = time/text. Listed in w.PetRecord.abe.
     /// </summary>
-    internal class w
+    internal class FaceImage
     {
         internal int a;
         internal int mx;
