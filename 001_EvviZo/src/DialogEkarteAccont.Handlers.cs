@@ -167,7 +167,7 @@ namespace EvviZo
 			}
 		}
 
-		// 選ぶ行が変わる前に料金のツールチップを消す (w.ae の明細の一覧と同じ)
+		// 選ぶ行が変わる前に料金のツールチップを消す (w.SalesEntryForm の明細の一覧と同じ)
 		private void c1fg_contents_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
 		{
 			if (this.c1SuperTooltip1 != null)

@@ -45,7 +45,7 @@ namespace EvviZo
 		}
 
 		// .cs:1925 (Load): the settings an account works with, as the account screen (FormAccount.LoadMasterData) and the
-		// sales entry (w.ae.xU) read them: the spec account setting the details are drawn by, the insurances.
+		// sales entry (w.SalesEntryForm.xU) read them: the spec account setting the details are drawn by, the insurances.
 		private void input_load_common_data()
 		{
 			global::w.ag.LoadSpecAccntSettingFromDB();

@@ -1,6 +1,6 @@
 namespace EvviZo
 {
-	// The results the sales entry (w.ae) reads back after OK (w/ae.2.Designer.cs:281-283) under their short names,
+	// The results the sales entry (w.SalesEntryForm) reads back after OK (w/ae.2.Designer.cs:281-283) under their short names,
 	// in declaration order: the card update, the self-register update and the card company.
 	public partial class DialogSalesEditPayMethod
 	{

@@ -15,7 +15,7 @@ namespace EvviZo
 			Pay();
 		}
 
-		// 会計の確定: 明細があり負担額が負でないことを確かめ (w.ae の登録と同じ確認)、会計の内容を確かめてから書く
+		// 会計の確定: 明細があり負担額が負でないことを確かめ (w.SalesEntryForm の登録と同じ確認)、会計の内容を確かめてから書く
 		private void Pay()
 		{
 			if (!ConfirmAccount())

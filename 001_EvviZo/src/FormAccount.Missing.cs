@@ -8,7 +8,7 @@ namespace EvviZo
 	{
 		// Members the pieces call that no piece of the class holds; each names its callers (and, for a
 		// handler, the control of FormAccount.Designer.cs it is wired to). Those the screen's controls reach
-		// do what their callers ask, as their twins in the single and the multi account (w.ae) do; the
+		// do what their callers ask, as their twins in the single and the multi account (w.SalesEntryForm) do; the
 		// ones that come only after the spec's tables are read throw NotSupportedException. The open/close
 		// labels of the deposit and payment edits show and hide their edit panels (BillingForm names them
 		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).

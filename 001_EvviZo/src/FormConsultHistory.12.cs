@@ -277,7 +277,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(DataRow iROW, fd iDTL)
+		private void a(DataRow iROW, ThumbnailFrame iDTL)
 		{
 			try
 			{
@@ -288,7 +288,7 @@ namespace EvviZo
 				}
 				else
 				{
-					fd fd = iDTL;
+					ThumbnailFrame fd = iDTL;
 					string text;
 					if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(iROW[global::g.kk.aaqu()])))
 					{
@@ -340,7 +340,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(string iPath, fd iDtl)
+		private void a(string iPath, ThumbnailFrame iDtl)
 		{
 			if (File.Exists(iPath))
 			{

@@ -251,7 +251,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private void LoadPhotoThumbnail(DataRow dr, FormConsultHistory.fd fd)
+		private void LoadPhotoThumbnail(DataRow dr, FormConsultHistory.ThumbnailFrame fd)
 		{
 			string text = Conversions.ToString(dr["photo"]);
 			string path = global::w.ac.PATH_DATA_TREATMENT_DIR + @"\" + text;
@@ -396,7 +396,7 @@ namespace EvviZo
 			}
 		}
 
-		private void LoadMovieThumbnail(DataRow dr, FormConsultHistory.fd fd)
+		private void LoadMovieThumbnail(DataRow dr, FormConsultHistory.ThumbnailFrame fd)
         {
             fd.Perforation = true;
 

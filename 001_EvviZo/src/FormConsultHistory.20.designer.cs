@@ -11,7 +11,7 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : Form
 	{
-		private void x(System.Data.DataRow row, EvviZo.FormConsultHistory.fd view)
+		private void x(System.Data.DataRow row, EvviZo.FormConsultHistory.ThumbnailFrame view)
 		{
 			try
 			{

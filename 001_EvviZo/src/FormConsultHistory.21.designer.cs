@@ -13,7 +13,7 @@ namespace EvviZo
 {
     public partial class FormConsultHistory : Form
     {
-        private partial class fd
+        private partial class ThumbnailFrame
         {
             public delegate void kh(object sender, MouseEventArgs e);
 
@@ -59,63 +59,63 @@ namespace EvviZo
 
                 internal static void AddItemClick(object owner, a handler)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     frame.tpj = (a)Delegate.Combine(frame.tpj, handler);
                 }
 
                 internal static void RemoveItemClick(object owner, a handler)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     frame.tpj = (a)Delegate.Remove(frame.tpj, handler);
                 }
 
                 internal static void AddItemMouse(object owner, w handler)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     frame.tpk = (w)Delegate.Combine(frame.tpk, handler);
                 }
 
                 internal static void RemoveItemMouse(object owner, w handler)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     frame.tpk = (w)Delegate.Remove(frame.tpk, handler);
                 }
 
                 internal static void AddItemRightClick(object owner, kh handler)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     frame.tpl = (kh)Delegate.Combine(frame.tpl, handler);
                 }
 
                 internal static void RemoveItemRightClick(object owner, kh handler)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     frame.tpl = (kh)Delegate.Remove(frame.tpl, handler);
                 }
 
                 internal static PanelEx GetFrame(object owner)
                 {
-                    return ((fd)owner).tpa;
+                    return ((ThumbnailFrame)owner).tpa;
                 }
 
                 internal static PictureBox GetPicture(object owner)
                 {
-                    return ((fd)owner).tpb;
+                    return ((ThumbnailFrame)owner).tpb;
                 }
 
                 internal static Label GetCaption(object owner)
                 {
-                    return ((fd)owner).tpc;
+                    return ((ThumbnailFrame)owner).tpc;
                 }
 
                 internal static bool GetPerforation(object owner)
                 {
-                    return ((fd)owner).tpd.Visible;
+                    return ((ThumbnailFrame)owner).tpd.Visible;
                 }
 
                 internal static void SetPerforation(object owner, bool value)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     if (value)
                     {
                         frame.tpd = new Panel();
@@ -191,37 +191,37 @@ namespace EvviZo
 
                 internal static bool GetMarkVisible(object owner)
                 {
-                    return ((fd)owner).tpf.Visible;
+                    return ((ThumbnailFrame)owner).tpf.Visible;
                 }
 
                 internal static void SetMarkVisible(object owner, bool value)
                 {
-                    ((fd)owner).tpf.Visible = value;
+                    ((ThumbnailFrame)owner).tpf.Visible = value;
                 }
 
                 internal static string GetKey(object owner)
                 {
-                    return ((fd)owner).tpg;
+                    return ((ThumbnailFrame)owner).tpg;
                 }
 
                 internal static void SetKey(object owner, string value)
                 {
-                    ((fd)owner).tpg = value;
+                    ((ThumbnailFrame)owner).tpg = value;
                 }
 
                 internal static string GetTag(object owner)
                 {
-                    return ((fd)owner).tph;
+                    return ((ThumbnailFrame)owner).tph;
                 }
 
                 internal static void SetTag(object owner, string value)
                 {
-                    ((fd)owner).tph = value;
+                    ((ThumbnailFrame)owner).tph = value;
                 }
 
                 internal static void Clear(object owner)
                 {
-                    var frame = (fd)owner;
+                    var frame = (ThumbnailFrame)owner;
                     try
                     {
                         frame.tpa.Visible = false;
@@ -243,7 +243,7 @@ namespace EvviZo
 
                 internal static void PerformClick(object owner)
                 {
-                    ((fd)owner).Jg(owner, new EventArgs());
+                    ((ThumbnailFrame)owner).Jg(owner, new EventArgs());
                 }
             }
         }

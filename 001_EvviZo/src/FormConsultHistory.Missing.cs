@@ -710,7 +710,7 @@ namespace EvviZo
 		}
 
 		// .12.cs:319
-		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
+		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
@@ -1154,7 +1154,7 @@ namespace EvviZo
 		}
 
 		// .12.cs:315
-		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
+		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}

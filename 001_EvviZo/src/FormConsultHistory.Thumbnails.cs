@@ -10,7 +10,7 @@ namespace EvviZo
 		/// One image thumbnail of the image list: frame, picture, caption, the perforation strips
 		/// on both sides, the selection mark, its key and tag, and its click events.
 		/// </summary>
-		private partial class fd
+		private partial class ThumbnailFrame
 		{
 			internal PanelEx tpa;
 			internal PictureBox tpb;

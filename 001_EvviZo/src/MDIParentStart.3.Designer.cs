@@ -15,11 +15,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.TABLE);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.TABLE);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adfu());
                 ba.Append(global::g.kk.adfv());
@@ -28,13 +28,13 @@ namespace EvviZo
                 ba.Append(global::g.kk.adfy());
                 ba.Append(global::g.kk.ytg());
 
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adfz());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adga());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adgb());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adgc());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adgd());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adge());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TABLE + global::g.kk.adgf());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adfz());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adga());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adgb());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adgc());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adgd());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adge());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TABLE + global::g.kk.adgf());
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
             }
@@ -50,11 +50,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_B + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_B + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.PET_TYPE_SECT);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.PET_TYPE_SECT);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adfm());
                 ba.Append(global::g.kk.adfn());
@@ -83,7 +83,7 @@ namespace EvviZo
             try
             {
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.MFEE);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.MFEE);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adfc());
                 ba.Append(global::g.kk.adbm());
@@ -114,7 +114,7 @@ namespace EvviZo
             try
             {
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.MFILE);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.MFILE);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adde());
                 ba.Append(global::g.kk.addf());
@@ -157,7 +157,7 @@ namespace EvviZo
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
                 ba.Clear();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.MFILE_SUB);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.MFILE_SUB);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adeo());
                 ba.Append(global::g.kk.adep());
@@ -190,7 +190,7 @@ namespace EvviZo
             try
             {
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.KART);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.KART);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adco());
                 ba.Append(global::g.kk.adcp());
@@ -224,11 +224,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_B + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_B + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.MSTSERV);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.MSTSERV);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adcl());
                 ba.Append(global::g.kk.acxy());
@@ -250,11 +250,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_B + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_B + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.IDX);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.IDX);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adcb());
                 ba.Append(global::g.kk.adcc());
@@ -282,7 +282,7 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqx() + AddOn7.l.TAXS;
+                @as.CommandText = global::g.kk.abqx() + AddOn7.OldTableNames.TAXS;
                 @as.CommandText += global::g.kk.adbt();
                 @as.CommandText += global::g.kk.acxy();
                 @as.CommandText += global::g.kk.adbu();
@@ -309,7 +309,7 @@ namespace EvviZo
             try
             {
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.RESERVE);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.RESERVE);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adbl());
                 ba.Append(global::g.kk.adbm());
@@ -335,11 +335,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.PASSBOOK);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.PASSBOOK);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.adba());
                 ba.Append(global::g.kk.adbb());
@@ -347,12 +347,12 @@ namespace EvviZo
                 ba.Append(global::g.kk.adbd());
                 ba.Append(global::g.kk.adbe());
                 ba.Append(global::g.kk.ytg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.PASSBOOK + global::g.kk.adbf());
-                ba.Append(global::g.kk.zej() + AddOn7.l.PASSBOOK + global::g.kk.adbg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.PASSBOOK + global::g.kk.adbh());
-                ba.Append(global::g.kk.zej() + AddOn7.l.PASSBOOK + global::g.kk.adbi());
-                ba.Append(global::g.kk.zej() + AddOn7.l.PASSBOOK + global::g.kk.adbj());
-                ba.Append(global::g.kk.zej() + AddOn7.l.PASSBOOK + global::g.kk.adbk());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.PASSBOOK + global::g.kk.adbf());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.PASSBOOK + global::g.kk.adbg());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.PASSBOOK + global::g.kk.adbh());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.PASSBOOK + global::g.kk.adbi());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.PASSBOOK + global::g.kk.adbj());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.PASSBOOK + global::g.kk.adbk());
 
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
@@ -369,11 +369,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.aczy());
                 ba.Append(global::g.kk.aczz());
@@ -386,41 +386,41 @@ namespace EvviZo
                 ba.Append(global::g.kk.adag());
                 ba.Append(global::g.kk.adah());
                 ba.Append(global::g.kk.ytg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adai());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adaj());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adak());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adal());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adam());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adan());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adao());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adap());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adaq());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adar());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adas());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adat());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adau());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adav());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adaw());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adax());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.aday());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SR7RENPA);
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SR7RENPA);
                 ba.Append(global::g.kk.adaz());
 
                 @as.CommandText = ba.ToString();
@@ -438,27 +438,27 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 string tblname = Conversions.ToString(global::g.kk.absg());
-                @as.CommandText = global::g.kk.aczp() + AddOn7.l.TLOG_SOURCE + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.aczp() + AddOn7.OldTableNames.TLOG_SOURCE + global::g.kk.yqa();
                 var ma = RuntimeHelpers.GetObjectValue(@as.ExecuteScalar());
                 if (Versioned.IsNumeric(RuntimeHelpers.GetObjectValue(ma)))
                     tblname = Conversions.ToString(ma);
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.TLOG);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.TLOG);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.aczq());
                 ba.Append(global::g.kk.aczr());
                 ba.Append(global::g.kk.aczs());
                 ba.Append(global::g.kk.aczt());
                 ba.Append(global::g.kk.ytg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TLOG + global::g.kk.aczu());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TLOG + global::g.kk.aczv());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TLOG + global::g.kk.aczw() + tblname + global::g.kk.ytg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TLOG + global::g.kk.aczx());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TLOG + global::g.kk.aczu());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TLOG + global::g.kk.aczv());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TLOG + global::g.kk.aczw() + tblname + global::g.kk.ytg());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TLOG + global::g.kk.aczx());
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
             }
@@ -474,19 +474,19 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.TIMS);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.TIMS);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.aczj());
                 ba.Append(global::g.kk.aczk());
                 ba.Append(global::g.kk.aczl());
                 ba.Append(global::g.kk.aczm());
                 ba.Append(global::g.kk.ytg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TIMS + global::g.kk.aczn());
-                ba.Append(global::g.kk.zej() + AddOn7.l.TIMS + global::g.kk.aczo());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TIMS + global::g.kk.aczn());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.TIMS + global::g.kk.aczo());
 
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
@@ -503,16 +503,16 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.SYSM);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.SYSM);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.aczg());
                 ba.Append(global::g.kk.aczh());
                 ba.Append(global::g.kk.ytg());
-                ba.Append(global::g.kk.zej() + AddOn7.l.SYSM + global::g.kk.aczi());
+                ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SYSM + global::g.kk.aczi());
 
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
@@ -529,11 +529,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_B + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_B + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.KIND);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.KIND);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.acyz());
                 ba.Append(global::g.kk.acza());
@@ -560,11 +560,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_B + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_B + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.PRICE);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.PRICE);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.acyw());
                 ba.Append(global::g.kk.acxy());
@@ -587,11 +587,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.DEPT);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.DEPT);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.acyo());
                 ba.Append(global::g.kk.acyp());
@@ -602,7 +602,7 @@ namespace EvviZo
                 @as.CommandText = ba.ToString();
                 @as.ExecuteNonQuery();
 
-                @as.CommandText = global::g.kk.zej() + AddOn7.l.DEPT;
+                @as.CommandText = global::g.kk.zej() + AddOn7.OldTableNames.DEPT;
                 @as.CommandText += global::g.kk.acys();
                 @as.CommandText += global::g.kk.acyt();
                 @as.CommandText += global::g.kk.acyu();
@@ -626,11 +626,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_B + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_B + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.PERSON);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.PERSON);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.acyl());
                 ba.Append(global::g.kk.acym());
@@ -652,11 +652,11 @@ namespace EvviZo
         {
             try
             {
-                @as.CommandText = global::g.kk.abqo() + AddOn7.l.RENAME_ARGS_A + global::g.kk.yqa();
+                @as.CommandText = global::g.kk.abqo() + AddOn7.OldTableNames.RENAME_ARGS_A + global::g.kk.yqa();
                 @as.ExecuteNonQuery();
 
                 var ba = new StringBuilder();
-                ba.Append(global::g.kk.abqx() + AddOn7.l.SYSTABLE);
+                ba.Append(global::g.kk.abqx() + AddOn7.OldTableNames.SYSTABLE);
                 ba.Append(global::g.kk.yht());
                 ba.Append(global::g.kk.acyi());
                 ba.Append(global::g.kk.acyj());
@@ -664,9 +664,9 @@ namespace EvviZo
                 ba.Append(global::g.kk.ytg());
 
                 var tblname = DateAndTime.Now.ToString(Conversions.ToString(global::g.kk.aaov()));
-                foreach (var s in AddOn7.l.STAMP_COLUMNS)
+                foreach (var s in AddOn7.OldTableNames.STAMP_COLUMNS)
                 {
-                    ba.Append(global::g.kk.zej() + AddOn7.l.SYSTABLE + global::g.kk.abrd() + s + global::g.kk.abre() + tblname + global::g.kk.abrf());
+                    ba.Append(global::g.kk.zej() + AddOn7.OldTableNames.SYSTABLE + global::g.kk.abrd() + s + global::g.kk.abre() + tblname + global::g.kk.abrf());
                 }
 
                 @as.CommandText = ba.ToString();

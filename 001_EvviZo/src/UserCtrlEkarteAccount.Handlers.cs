@@ -222,7 +222,7 @@ namespace EvviZo
 			}
 		}
 
-		// 料金の一覧 (BeforeSelChange): 選ぶ行が変わる前にツールチップを消す (w.ae の明細の一覧と同じ)
+		// 料金の一覧 (BeforeSelChange): 選ぶ行が変わる前にツールチップを消す (w.SalesEntryForm の明細の一覧と同じ)
 		private void w(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
 		{
 			if (this._contentsTooltip != null)

@@ -2,7 +2,7 @@ namespace AddOn7
 {
     // The table names of the older tables the main window converts (MDIParentStart.3.Designer.cs), the object type
     // each rename names, and the stamp columns the system table gets.
-    internal static class l
+    internal static class OldTableNames
     {
         internal static readonly string DEPT = "DEPT";
 

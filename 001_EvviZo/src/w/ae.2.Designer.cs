@@ -9,7 +9,7 @@ using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace w {
-    partial class ae : System.Windows.Forms.Form
+    partial class SalesEntryForm : System.Windows.Forms.Form
     {
         //フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
         [System.Diagnostics.DebuggerNonUserCode()]

@@ -12,7 +12,7 @@ using System.ComponentModel;
 
 namespace w
 {
-	internal partial class ae : System.Windows.Forms.Form
+	internal partial class SalesEntryForm : System.Windows.Forms.Form
 	{
 		#region 細部
 		/// <summary>

@@ -13,7 +13,7 @@ using Res = g.kk;
 
 namespace w
 {
-    internal partial class ae : System.Windows.Forms.Form
+    internal partial class SalesEntryForm : System.Windows.Forms.Form
     {
         private void SalesGrid_MouseEnterCell(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
         {

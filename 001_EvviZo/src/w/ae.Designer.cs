@@ -8,7 +8,7 @@ using System.Windows.Forms;
 using Microsoft.VisualBasic;
 namespace w
 {
-	internal partial class ae : System.Windows.Forms.Form
+	internal partial class SalesEntryForm : System.Windows.Forms.Form
 	{
 		//保険負担額（税抜）
 		private int CalcInsPaymentExTax(decimal rate)

@@ -4,7 +4,7 @@ namespace w
 	// constructor sets (declaration order as the short names run, htr ... hzd), and its designer part wit(),
 	// which the constructor calls after setting the state. The controls are placed in two columns; their
 	// captions and contents are set by the code when the sale is shown.
-	internal partial class ae
+	internal partial class SalesEntryForm
 	{
 		private System.ComponentModel.IContainer hkf;
 		private System.Windows.Forms.Label htr;

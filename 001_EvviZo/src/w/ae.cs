@@ -1,6 +1,6 @@
 namespace w
 {
-	internal partial class ae : System.Windows.Forms.Form
+	internal partial class SalesEntryForm : System.Windows.Forms.Form
 	{
 		internal virtual System.Windows.Forms.Label ung {
 			get { return htr; }
@@ -466,7 +466,7 @@ namespace w
 			}
 		}
 		
-		internal ae(System.Data.DataSet dataSet, string itemCode)
+		internal SalesEntryForm(System.Data.DataSet dataSet, string itemCode)
 		{
 			Shown += new System.EventHandler(vV);
 			Load += new System.EventHandler(vJ);

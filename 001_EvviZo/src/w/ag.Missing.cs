@@ -18,7 +18,7 @@ namespace w
 			throw new System.NotSupportedException("w.ag.a(string)");
 		}
 
-		// Master loads of FormAccount.LoadMasterData (FormAccount.4.cs:1171-1192) and w.ae.xU (w/ae.cs:677-686).
+		// Master loads of FormAccount.LoadMasterData (FormAccount.4.cs:1171-1192) and w.SalesEntryForm.xU (w/ae.cs:677-686).
 		internal static void rsz()
 		{
 			throw new System.NotSupportedException("w.ag.rsz");

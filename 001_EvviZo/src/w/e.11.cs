@@ -46,7 +46,7 @@ namespace w
 		// The notice shown by ShowNotice and the wait form of ShowWaitForm.
 		private static EvviZo.FormNotice rnp;
 
-		private static fl rnq;
+		private static ProgressForm rnq;
 
 		// Text saved on entering a text box, restored on leaving it.
 		private static string rno;

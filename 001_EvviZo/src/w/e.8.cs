@@ -80,7 +80,7 @@ namespace w
         }
 
         // メッセージ表示 Form
-        private class fl : Form
+        private class ProgressForm : Form
         {
             private string message;
             private Label messageLabel;
@@ -98,7 +98,7 @@ namespace w
                 }
             }
 
-            public fl(string msg, Form parent)
+            public ProgressForm(string msg, Form parent)
             {
                 Load += ProgressForm_Load;
                 messageLabel = new Label();

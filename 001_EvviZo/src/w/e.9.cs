@@ -55,7 +55,7 @@ namespace w
                 // one. Null arguments show nothing.
                 if (rnq is null)
                 {
-                    rnq = new fl(message, owner);
+                    rnq = new ProgressForm(message, owner);
                     rnq.Show();
                     // Update paints the form at once, because the caller is expected to block the
                     // UI thread with long work right after.

@@ -144,7 +144,7 @@ namespace w
 			throw new System.NotSupportedException("w.EtcFunction.xih");
 		}
 
-		// The accounting screen (FormAccount), the karte billing (DialogEkarteAccont) and the sales entry (w.ae).
+		// The accounting screen (FormAccount), the karte billing (DialogEkarteAccont) and the sales entry (w.SalesEntryForm).
 		// FormAccount.4.cs:1185 (LoadMasterData)
 		internal static void c()
 		{
