@@ -501,11 +501,11 @@ namespace EvviZo
 		// 保存済みのプリンタ設定 (SavePrintSetting が書いたもの)。無ければ既定のプリンタ
 		private void LoadPrintSetting()
 		{
-			m_printerName = global::w.EtcFunction.x(s_regKey, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
-			m_paperName = global::w.EtcFunction.x(s_regKey, global::w.ac.REG_NAME_PAPERNAME, m_paperName);
-			m_landscape = global::w.EtcFunction.x(s_regKey, global::w.ac.REG_NAME_LANDSCAPE, m_landscape);
-			m_sourceName = global::w.EtcFunction.x(s_regKey, global::w.ac.REG_NAME_SOURCENAME, m_sourceName);
-			m_color = global::w.EtcFunction.x(s_regKey, global::w.ac.REG_NAME_COLOR, m_color);
+			m_printerName = global::w.EtcFunction.GetRegistrySetting(s_regKey, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			m_paperName = global::w.EtcFunction.GetRegistrySetting(s_regKey, global::w.ac.REG_NAME_PAPERNAME, m_paperName);
+			m_landscape = global::w.EtcFunction.GetRegistrySetting(s_regKey, global::w.ac.REG_NAME_LANDSCAPE, m_landscape);
+			m_sourceName = global::w.EtcFunction.GetRegistrySetting(s_regKey, global::w.ac.REG_NAME_SOURCENAME, m_sourceName);
+			m_color = global::w.EtcFunction.GetRegistrySetting(s_regKey, global::w.ac.REG_NAME_COLOR, m_color);
 		}
 
 		private void DialogPrintSettingBloodCerti_Shown(object sender, EventArgs e)

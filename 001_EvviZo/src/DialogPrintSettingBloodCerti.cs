@@ -649,12 +649,12 @@ namespace EvviZo
 		/// </summary>
 		private void SavePrintSetting(string sKey)
 		{
-			EtcFunction.xhc(sKey, ac.REG_NAME_PRINTERNAME, m_printerName);
-			EtcFunction.xhc(sKey, ac.REG_NAME_PAPERNAME, m_paperName);
-			EtcFunction.xhc(sKey, ac.wO, Conversions.ToString(m_posX) + "," + Conversions.ToString(m_posY));
-			EtcFunction.xhc(sKey, ac.REG_NAME_LANDSCAPE, m_landscape);
-			EtcFunction.xhc(sKey, ac.REG_NAME_SOURCENAME, m_sourceName);
-			EtcFunction.xhc(sKey, ac.REG_NAME_COLOR, m_color);
+			EtcFunction.SetRegistrySetting(sKey, ac.REG_NAME_PRINTERNAME, m_printerName);
+			EtcFunction.SetRegistrySetting(sKey, ac.REG_NAME_PAPERNAME, m_paperName);
+			EtcFunction.SetRegistrySetting(sKey, ac.wO, Conversions.ToString(m_posX) + "," + Conversions.ToString(m_posY));
+			EtcFunction.SetRegistrySetting(sKey, ac.REG_NAME_LANDSCAPE, m_landscape);
+			EtcFunction.SetRegistrySetting(sKey, ac.REG_NAME_SOURCENAME, m_sourceName);
+			EtcFunction.SetRegistrySetting(sKey, ac.REG_NAME_COLOR, m_color);
 		}
 
 		internal Margins GetPrintMargins(PrintDocument printDoc, C1Report c1Report)

@@ -322,14 +322,14 @@ namespace EvviZo {
         private void _SetPrinter(string regpath) {
             // All six values are written to the same key, so printer, paper, size, orientation,
             // tray and colour are always saved together.
-            global::w.EtcFunction.xhc(regpath, ac.REG_NAME_PRINTERNAME, _printerName);
-            global::w.EtcFunction.xhc(regpath, ac.REG_NAME_PAPERNAME, _paperName);
+            global::w.EtcFunction.SetRegistrySetting(regpath, ac.REG_NAME_PRINTERNAME, _printerName);
+            global::w.EtcFunction.SetRegistrySetting(regpath, ac.REG_NAME_PAPERNAME, _paperName);
             // Width and height go into one value joined by a separator; code that reads it back
             // has to split on that same separator.
-            global::w.EtcFunction.xhc(regpath, ac.wO, Conversions.ToString(_paperWidth) + (string)kk.zae() + Conversions.ToString(_paperHeight));
-            global::w.EtcFunction.xhc(regpath, ac.REG_NAME_LANDSCAPE, _landscape);
-            global::w.EtcFunction.xhc(regpath, ac.REG_NAME_SOURCENAME, _sourceName);
-            global::w.EtcFunction.xhc(regpath, ac.REG_NAME_COLOR, _color);
+            global::w.EtcFunction.SetRegistrySetting(regpath, ac.wO, Conversions.ToString(_paperWidth) + (string)kk.zae() + Conversions.ToString(_paperHeight));
+            global::w.EtcFunction.SetRegistrySetting(regpath, ac.REG_NAME_LANDSCAPE, _landscape);
+            global::w.EtcFunction.SetRegistrySetting(regpath, ac.REG_NAME_SOURCENAME, _sourceName);
+            global::w.EtcFunction.SetRegistrySetting(regpath, ac.REG_NAME_COLOR, _color);
         }
 
         private FormPrintPreview _m_frmpreview;

@@ -423,7 +423,7 @@ namespace EvviZo
 
 		private void btn_next_Click(object sender, EventArgs e)
 		{
-			global::w.EtcFunction.xif((string)kk.agvb());
+			global::w.EtcFunction.WriteTrace((string)kk.agvb());
 			this.PrintHospCard();
 		}
 
@@ -434,18 +434,18 @@ namespace EvviZo
 
 		private void btn_preview_Click(object sender, EventArgs e)
 		{
-			global::w.EtcFunction.xif((string)kk.agur());
+			global::w.EtcFunction.WriteTrace((string)kk.agur());
 			this.ShowPreview();
 		}
 
 		private void SaveSetting(string subKeyName)
 		{
-			global::w.EtcFunction.xhc(subKeyName, global::w.ac.REG_NAME_PRINTERNAME, this.prtName);
-			global::w.EtcFunction.xhc(subKeyName, global::w.ac.REG_NAME_PAPERNAME, this.paperName);
-			global::w.EtcFunction.xhc(subKeyName, global::w.ac.wO, Conversions.ToString(this.offsetX) + (string)kk.zae() + Conversions.ToString(this.offsetY));
-			global::w.EtcFunction.xhc(subKeyName, global::w.ac.REG_NAME_LANDSCAPE, this.landscape);
-			global::w.EtcFunction.xhc(subKeyName, global::w.ac.REG_NAME_SOURCENAME, this.sourceName);
-			global::w.EtcFunction.xhc(subKeyName, global::w.ac.REG_NAME_COLOR, this.color);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_PRINTERNAME, this.prtName);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_PAPERNAME, this.paperName);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.wO, Conversions.ToString(this.offsetX) + (string)kk.zae() + Conversions.ToString(this.offsetY));
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_LANDSCAPE, this.landscape);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_SOURCENAME, this.sourceName);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_COLOR, this.color);
 		}
 
 		private void PrintHospCard()
@@ -489,10 +489,10 @@ namespace EvviZo
 			IntPtr handle = IntPtr.Zero;
 			try
 			{
-				global::w.EtcFunction.xif((string)kk.aguu());
+				global::w.EtcFunction.WriteTrace((string)kk.aguu());
 				PrintDocument document = xnp.Document;
 				document.PrinterSettings.PrinterName = this.prtName;
-				handle = global::w.EtcFunction.xgt(this.prtName, xoq);
+				handle = global::w.EtcFunction.LoadLayoutFile(this.prtName, xoq);
 				bool flag = handle != IntPtr.Zero;
 				if (flag)
 				{
@@ -554,11 +554,11 @@ namespace EvviZo
 				Margins margins = new Margins(0, 0, 0, 0);
 				document.DefaultPageSettings.Margins = margins;
 				document.PrinterSettings.DefaultPageSettings.Margins = margins;
-				global::w.EtcFunction.xif((string)kk.aguv());
-				global::w.EtcFunction.xif((string)kk.ahnd());
+				global::w.EtcFunction.WriteTrace((string)kk.aguv());
+				global::w.EtcFunction.WriteTrace((string)kk.ahnd());
 				document.Print();
-				global::w.EtcFunction.xif((string)kk.almk());
-				global::w.EtcFunction.xif((string)kk.aoht());
+				global::w.EtcFunction.WriteTrace((string)kk.almk());
+				global::w.EtcFunction.WriteTrace((string)kk.aoht());
 			}
 			catch (Exception ex)
 			{

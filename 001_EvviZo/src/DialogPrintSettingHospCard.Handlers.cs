@@ -27,17 +27,17 @@ namespace EvviZo
 		private void LoadPrintSetting()
 		{
 			string key = this.SettingKey;
-			this.prtName = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
-			this.paperName = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_PAPERNAME, this.paperName);
-			string[] offset = Strings.Split(global::w.EtcFunction.x(key, global::w.ac.wO, ""), (string)kk.zae(), -1, CompareMethod.Binary);
+			this.prtName = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			this.paperName = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_PAPERNAME, this.paperName);
+			string[] offset = Strings.Split(global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.wO, ""), (string)kk.zae(), -1, CompareMethod.Binary);
 			if (offset.Length >= 2 && Versioned.IsNumeric(offset[0]) && Versioned.IsNumeric(offset[1]))
 			{
 				this.offsetX = Conversions.ToInteger(offset[0]);
 				this.offsetY = Conversions.ToInteger(offset[1]);
 			}
-			this.landscape = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_LANDSCAPE, this.landscape);
-			this.sourceName = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_SOURCENAME, this.sourceName);
-			this.color = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_COLOR, this.color);
+			this.landscape = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_LANDSCAPE, this.landscape);
+			this.sourceName = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_SOURCENAME, this.sourceName);
+			this.color = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_COLOR, this.color);
 			this.ShowPrintSetting();
 		}
 

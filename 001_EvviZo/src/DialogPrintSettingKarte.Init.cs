@@ -273,17 +273,17 @@ namespace EvviZo
 		private void cbbx_format_SelectedIndexChanged(object sender, EventArgs e)
 		{
 			string key = cbbx_format.Text;
-			prt_printername = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
-			prt_papername = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_PAPERNAME, prt_papername);
-			string[] margin = Strings.Split(global::w.EtcFunction.x(key, global::w.ac.wO, ""), (string)global::g.kk.zae(), -1, CompareMethod.Binary);
+			prt_printername = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
+			prt_papername = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_PAPERNAME, prt_papername);
+			string[] margin = Strings.Split(global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.wO, ""), (string)global::g.kk.zae(), -1, CompareMethod.Binary);
 			if (margin.Length >= 2 && Versioned.IsNumeric(margin[0]) && Versioned.IsNumeric(margin[1]))
 			{
 				prt_X = Conversions.ToInteger(margin[0]);
 				prt_Y = Conversions.ToInteger(margin[1]);
 			}
-			prt_landscape = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_LANDSCAPE, prt_landscape);
-			prt_sourcename = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_SOURCENAME, prt_sourcename);
-			prt_color = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_COLOR, prt_color);
+			prt_landscape = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_LANDSCAPE, prt_landscape);
+			prt_sourcename = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_SOURCENAME, prt_sourcename);
+			prt_color = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_COLOR, prt_color);
 			ShowPrinterParam();
 		}
 

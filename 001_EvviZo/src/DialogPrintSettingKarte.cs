@@ -161,7 +161,7 @@ namespace EvviZo
         {
             // A log entry is written before the preview starts so that the action is recorded even
             // if the preview fails.
-            global::w.EtcFunction.xif((string)global::g.kk.agur());
+            global::w.EtcFunction.WriteTrace((string)global::g.kk.agur());
             PreviewKarte();
         }
 
@@ -229,7 +229,7 @@ namespace EvviZo
         private void btn_next_Click(object sender, EventArgs e)
         {
             // A log entry is written before printing starts, in the same way as for preview.
-            global::w.EtcFunction.xif((string)global::g.kk.agvb());
+            global::w.EtcFunction.WriteTrace((string)global::g.kk.agvb());
             PrintKarte();
         }
 
@@ -302,16 +302,16 @@ namespace EvviZo
 
         private void SaveRegPrinterParam(string frm_key)
         {
-            global::w.EtcFunction.xhc(frm_key, global::w.ac.REG_NAME_PRINTERNAME, prt_printername);          // プリンタ名
-            global::w.EtcFunction.xhc(frm_key, global::w.ac.REG_NAME_PAPERNAME, prt_papername);              // 用紙名
+            global::w.EtcFunction.SetRegistrySetting(frm_key, global::w.ac.REG_NAME_PRINTERNAME, prt_printername);          // プリンタ名
+            global::w.EtcFunction.SetRegistrySetting(frm_key, global::w.ac.REG_NAME_PAPERNAME, prt_papername);              // 用紙名
             // Both margins are stored under one key as X, a separator, then Y. Reading them back
             // must split on that same separator.
-            global::w.EtcFunction.xhc(frm_key, global::w.ac.wO, Conversions.ToString(prt_X) + (string)global::g.kk.zae() + Conversions.ToString(prt_Y)); // 余白X, Yサイド
+            global::w.EtcFunction.SetRegistrySetting(frm_key, global::w.ac.wO, Conversions.ToString(prt_X) + (string)global::g.kk.zae() + Conversions.ToString(prt_Y)); // 余白X, Yサイド
 
             // 印刷向き
-            global::w.EtcFunction.xhc(frm_key, global::w.ac.REG_NAME_LANDSCAPE, prt_landscape);
-            global::w.EtcFunction.xhc(frm_key, global::w.ac.REG_NAME_SOURCENAME, prt_sourcename);             // 給紙トレイ名
-            global::w.EtcFunction.xhc(frm_key, global::w.ac.REG_NAME_COLOR, prt_color);                       // カラー
+            global::w.EtcFunction.SetRegistrySetting(frm_key, global::w.ac.REG_NAME_LANDSCAPE, prt_landscape);
+            global::w.EtcFunction.SetRegistrySetting(frm_key, global::w.ac.REG_NAME_SOURCENAME, prt_sourcename);             // 給紙トレイ名
+            global::w.EtcFunction.SetRegistrySetting(frm_key, global::w.ac.REG_NAME_COLOR, prt_color);                       // カラー
         }
 
         private void printer_subroutin(C1.C1Report.C1Report csreport, string frm_key)
@@ -322,14 +322,14 @@ namespace EvviZo
 
             try
             {
-                global::w.EtcFunction.xif((string)global::g.kk.aguu());
+                global::w.EtcFunction.WriteTrace((string)global::g.kk.aguu());
                 System.Drawing.Printing.PrintDocument prtDoc = csreport.Document;
 
                 prtDoc.PrinterSettings.PrinterName = prt_printername;
 
                 // The returned handle is owned here and is freed in the finally block whether
                 // printing succeeds or throws.
-                bufferHandle = global::w.EtcFunction.xgt(prt_printername, frm_key);
+                bufferHandle = global::w.EtcFunction.LoadLayoutFile(prt_printername, frm_key);
 
                 if (bufferHandle != IntPtr.Zero)
                 {
@@ -387,12 +387,12 @@ namespace EvviZo
                 prtDoc.DefaultPageSettings.Margins = margin;
                 prtDoc.PrinterSettings.DefaultPageSettings.Margins = margin;
 
-                global::w.EtcFunction.xif((string)global::g.kk.aguv());
-                global::w.EtcFunction.xif((string)global::g.kk.ahnd());
+                global::w.EtcFunction.WriteTrace((string)global::g.kk.aguv());
+                global::w.EtcFunction.WriteTrace((string)global::g.kk.ahnd());
                 prtDoc.Print();
-                global::w.EtcFunction.xif((string)global::g.kk.almk());
+                global::w.EtcFunction.WriteTrace((string)global::g.kk.almk());
 
-                global::w.EtcFunction.xif((string)global::g.kk.aoht());
+                global::w.EtcFunction.WriteTrace((string)global::g.kk.aoht());
             }
             catch (Exception ex)
             {

@@ -240,11 +240,11 @@ namespace EvviZo
 		// 保存された印刷設定を読み込んで表示する
 		private void DialogPrintSettingPostCard_Load(object sender, EventArgs e)
 		{
-			prop_string_amPrinterName = global::w.EtcFunction.x(ac.pv, clsConstProcessCommon.REG_NAME_PRINTERNAME, "");
-			prop_string_amPrinterSetting = global::w.EtcFunction.x(ac.pv, clsConstProcessCommon.REG_NAME_PAPERNAME, "");
-			prop_string_amPrinterLandscape = global::w.EtcFunction.x(ac.pv, clsConstProcessCommon.REG_NAME_LANDSCAPE, prop_string_amPrinterLandscape);
-			prop_string_amPapersource = global::w.EtcFunction.x(ac.pv, clsConstProcessCommon.REG_NAME_SOURCENAME, "");
-			prop_string_amPrinterColor = global::w.EtcFunction.x(ac.pv, clsConstProcessCommon.REG_NAME_COLOR, prop_string_amPrinterColor);
+			prop_string_amPrinterName = global::w.EtcFunction.GetRegistrySetting(ac.pv, clsConstProcessCommon.REG_NAME_PRINTERNAME, "");
+			prop_string_amPrinterSetting = global::w.EtcFunction.GetRegistrySetting(ac.pv, clsConstProcessCommon.REG_NAME_PAPERNAME, "");
+			prop_string_amPrinterLandscape = global::w.EtcFunction.GetRegistrySetting(ac.pv, clsConstProcessCommon.REG_NAME_LANDSCAPE, prop_string_amPrinterLandscape);
+			prop_string_amPapersource = global::w.EtcFunction.GetRegistrySetting(ac.pv, clsConstProcessCommon.REG_NAME_SOURCENAME, "");
+			prop_string_amPrinterColor = global::w.EtcFunction.GetRegistrySetting(ac.pv, clsConstProcessCommon.REG_NAME_COLOR, prop_string_amPrinterColor);
 			ShowSetting();
 			lbl_msg_prtset_load.Visible = prop_string_amPrinterName != "";
 			if (lbl_msg_prtset_load.Visible)

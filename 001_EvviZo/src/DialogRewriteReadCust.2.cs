@@ -160,7 +160,7 @@ namespace EvviZo
             int ret = global::w.RewriteCard.setInitReWriteABS();
             if (!global::w.RewriteCard.sBln_RWInitFlag)
             {
-                this.lbl_status.Text = Conversions.ToString(global::w.EtcFunction.xfx(ret));
+                this.lbl_status.Text = Conversions.ToString(global::w.EtcFunction.GetCardReturnCodeText(ret));
             }
         }
 

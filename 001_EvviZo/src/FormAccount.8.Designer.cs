@@ -327,7 +327,7 @@ namespace EvviZo
                     string s3 = settings[4];
                     string s4 = settings[5];
                     string p = EtcFunction.rqs(text);
-                    intPtr = EtcFunction.xgt(s, p);
+                    intPtr = EtcFunction.LoadLayoutFile(s, p);
                     System.Drawing.Printing.PrinterSettings printerSettings = null;
                     if (intPtr == IntPtr.Zero)
                     {

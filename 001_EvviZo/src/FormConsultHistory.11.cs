@@ -376,7 +376,7 @@ namespace EvviZo
 					return;
 				}
 				FileUtility.xih("");
-				FileUtility.xif(ResourceStrings.aobh());
+				FileUtility.WriteTrace(ResourceStrings.aobh());
 				DataRow data_set_ = dataTableE.Select(ResourceStrings.anbb() + Conversions.ToString(selectedKyokenId))[0];
 				FormPrintSettingCertificate formPrintSettingCertificate = new FormPrintSettingCertificate(FormPrintSettingCertificate.KYOKEN, Settings, CurrentKarte, data_set_);
 				try

@@ -403,10 +403,10 @@ namespace EvviZo {
 
             try
             {
-                global::w.EtcFunction.xif(global::g.kk.aguu());
+                global::w.EtcFunction.WriteTrace(global::g.kk.aguu());
                 System.Drawing.Printing.PrintDocument document = report.Document;
                 document.PrinterSettings.PrinterName = printerName;
-                devMode = global::w.EtcFunction.xgt(printerName, devModeKey);
+                devMode = global::w.EtcFunction.LoadLayoutFile(printerName, devModeKey);
 
 
                 if (!(devMode == System.IntPtr.Zero))
@@ -475,11 +475,11 @@ namespace EvviZo {
                 document.DefaultPageSettings.Margins = margins;
                 document.PrinterSettings.DefaultPageSettings.Margins = margins;
                 document.PrinterSettings.Copies = copies;
-                global::w.EtcFunction.xif(global::g.kk.aguv());
-                global::w.EtcFunction.xif(global::g.kk.ahnd());
+                global::w.EtcFunction.WriteTrace(global::g.kk.aguv());
+                global::w.EtcFunction.WriteTrace(global::g.kk.ahnd());
                 document.Print();
-                global::w.EtcFunction.xif(global::g.kk.almk());
-                global::w.EtcFunction.xif(global::g.kk.aoht());
+                global::w.EtcFunction.WriteTrace(global::g.kk.almk());
+                global::w.EtcFunction.WriteTrace(global::g.kk.aoht());
 
             }
             catch (Exception ex)

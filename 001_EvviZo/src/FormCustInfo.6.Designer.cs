@@ -219,7 +219,7 @@ namespace EvviZo
             }
             else if (initResult != 0)
             {
-                string message = Conversions.ToString(global::w.EtcFunction.xfx(initResult));
+                string message = Conversions.ToString(global::w.EtcFunction.GetCardReturnCodeText(initResult));
                 MessageBox.Show(message, (string)global::g.kk.zzb(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
         }

@@ -17,7 +17,7 @@ namespace EvviZo
                 {
                     System.Drawing.Printing.PrintDocument document = report.Document;
                     document.PrinterSettings.PrinterName = printerName;
-                    devMode = global::w.EtcFunction.xgt(printerName, settingKey);
+                    devMode = global::w.EtcFunction.LoadLayoutFile(printerName, settingKey);
                     if (devMode != IntPtr.Zero)
                     {
                         document.DefaultPageSettings.SetHdevmode(devMode);

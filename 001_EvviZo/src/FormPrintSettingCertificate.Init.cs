@@ -1543,11 +1543,11 @@ namespace EvviZo
 				rbtn_director_nk.Checked = true;
 				SetRepNameItems(cbbx_ky_print_deputy_setting);
 				string key = global::w.ac.pm;
-				printer_name = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_PRINTERNAME, new System.Drawing.Printing.PrinterSettings().PrinterName);
-				paper_name = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
-				print_landscape = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
-				print_msource = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
-				print_color = global::w.EtcFunction.x(key, global::w.ac.REG_NAME_COLOR, print_color);
+				printer_name = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_PRINTERNAME, new System.Drawing.Printing.PrinterSettings().PrinterName);
+				paper_name = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
+				print_landscape = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
+				print_msource = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
+				print_color = global::w.EtcFunction.GetRegistrySetting(key, global::w.ac.REG_NAME_COLOR, print_color);
 				ShowPrinter();
 				m_comments_fk = ListComments(cbbx_comment_fk, (string)global::g.kk.ypv() + global::w.ac.MST_PVNT_PRT_FILA_KENSA_CO + " ORDER BY disp_no", "kensa_name");
 				m_comments_nk = ListComments(cbbx_comment_nk, (string)global::g.kk.ypv() + global::w.ac.MST_PVNT_PRT_NEKO_KENSA_CO + " ORDER BY seq", "general_name");

@@ -2514,12 +2514,12 @@ namespace EvviZo
 		private void SavePrintSettings()
 		{
 			string key = global::w.ac.pm;
-			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_PRINTERNAME, printer_name);
-			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
-			global::w.EtcFunction.xhc(key, global::w.ac.wO, Conversions.ToString(offset_x) + (string)global::g.kk.zae() + Conversions.ToString(offset_y));
-			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
-			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
-			global::w.EtcFunction.xhc(key, global::w.ac.REG_NAME_COLOR, print_color);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_PRINTERNAME, printer_name);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.wO, Conversions.ToString(offset_x) + (string)global::g.kk.zae() + Conversions.ToString(offset_y));
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_COLOR, print_color);
 		}
 
 		/// <summary>

@@ -80,19 +80,19 @@ namespace EvviZo
 		// 前回の設定を読み込む
 		private void NP(object sender, EventArgs e)
 		{
-			cbx_copies.Checked = Conversions.ToBoolean(global::w.EtcFunction.x(s_setting_name, cbx_copies.Name, bool.FalseString));
+			cbx_copies.Checked = Conversions.ToBoolean(global::w.EtcFunction.GetRegistrySetting(s_setting_name, cbx_copies.Name, bool.FalseString));
 		}
 
 		// 今回の設定を保存する
 		private void xK()
 		{
-			global::w.EtcFunction.xhc(s_setting_name, cbx_copies.Name, cbx_copies.Checked.ToString());
+			global::w.EtcFunction.SetRegistrySetting(s_setting_name, cbx_copies.Name, cbx_copies.Checked.ToString());
 		}
 
 		// 印刷時に控えを含めるか (保存された設定)
 		internal static bool IsPrintCopies()
 		{
-			return Conversions.ToBoolean(global::w.EtcFunction.x(s_setting_name, "cbx_copies", bool.FalseString));
+			return Conversions.ToBoolean(global::w.EtcFunction.GetRegistrySetting(s_setting_name, "cbx_copies", bool.FalseString));
 		}
 	}
 }

@@ -272,7 +272,7 @@ namespace EvviZo
 				{
 					// The file is read outside the try block, so a read error here is thrown to
 					// the caller rather than turned into false.
-					fileData1 = EtcFunction.xfj(filePath1);
+					fileData1 = EtcFunction.GetBinaryFileData(filePath1);
 					// This fragment refers to a parameter that is only added later, when fileData1
 					// is not null. The two checks must stay paired: a file that exists always gets
 					// both the fragment and the parameter, and a file that is absent gets neither.
@@ -280,102 +280,102 @@ namespace EvviZo
 				}
 				if (File.Exists(filePath2))
 				{
-					fileData2 = EtcFunction.xfj(filePath2);
+					fileData2 = EtcFunction.GetBinaryFileData(filePath2);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyc()));
 				}
 				if (File.Exists(filePath3))
 				{
-					fileData3 = EtcFunction.xfj(filePath3);
+					fileData3 = EtcFunction.GetBinaryFileData(filePath3);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyd()));
 				}
 				if (File.Exists(filePath4))
 				{
-					fileData4 = EtcFunction.xfj(filePath4);
+					fileData4 = EtcFunction.GetBinaryFileData(filePath4);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abye()));
 				}
 				if (File.Exists(filePath5))
 				{
-					fileData5 = EtcFunction.xfj(filePath5);
+					fileData5 = EtcFunction.GetBinaryFileData(filePath5);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyf()));
 				}
 				if (File.Exists(filePath6))
 				{
-					fileData6 = EtcFunction.xfj(filePath6);
+					fileData6 = EtcFunction.GetBinaryFileData(filePath6);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyg()));
 				}
 				if (File.Exists(filePath7))
 				{
-					fileData7 = EtcFunction.xfj(filePath7);
+					fileData7 = EtcFunction.GetBinaryFileData(filePath7);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyh()));
 				}
 				if (File.Exists(filePath8))
 				{
-					fileData8 = EtcFunction.xfj(filePath8);
+					fileData8 = EtcFunction.GetBinaryFileData(filePath8);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyi()));
 				}
 				if (File.Exists(filePath9))
 				{
-					fileData9 = EtcFunction.xfj(filePath9);
+					fileData9 = EtcFunction.GetBinaryFileData(filePath9);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyj()));
 				}
 				if (File.Exists(filePath10))
 				{
-					fileData10 = EtcFunction.xfj(filePath10);
+					fileData10 = EtcFunction.GetBinaryFileData(filePath10);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyk()));
 				}
 				if (File.Exists(filePath11))
 				{
-					fileData11 = EtcFunction.xfj(filePath11);
+					fileData11 = EtcFunction.GetBinaryFileData(filePath11);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyl()));
 				}
 				if (File.Exists(filePath12))
 				{
-					fileData12 = EtcFunction.xfj(filePath12);
+					fileData12 = EtcFunction.GetBinaryFileData(filePath12);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abym()));
 				}
 				if (File.Exists(filePath13))
 				{
-					fileData13 = EtcFunction.xfj(filePath13);
+					fileData13 = EtcFunction.GetBinaryFileData(filePath13);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyn()));
 				}
 				if (File.Exists(filePath14))
 				{
-					fileData14 = EtcFunction.xfj(filePath14);
+					fileData14 = EtcFunction.GetBinaryFileData(filePath14);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyo()));
 				}
 				if (File.Exists(filePath15))
 				{
-					fileData15 = EtcFunction.xfj(filePath15);
+					fileData15 = EtcFunction.GetBinaryFileData(filePath15);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyp()));
 				}
 				if (File.Exists(filePath16))
 				{
-					fileData16 = EtcFunction.xfj(filePath16);
+					fileData16 = EtcFunction.GetBinaryFileData(filePath16);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyq()));
 				}
 				if (File.Exists(filePath17))
 				{
-					fileData17 = EtcFunction.xfj(filePath17);
+					fileData17 = EtcFunction.GetBinaryFileData(filePath17);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyr()));
 				}
 				if (File.Exists(filePath18))
 				{
-					fileData18 = EtcFunction.xfj(filePath18);
+					fileData18 = EtcFunction.GetBinaryFileData(filePath18);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abys()));
 				}
 				if (File.Exists(filePath19))
 				{
-					fileData19 = EtcFunction.xfj(filePath19);
+					fileData19 = EtcFunction.GetBinaryFileData(filePath19);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyt()));
 				}
 				if (File.Exists(filePath20))
 				{
-					fileData20 = EtcFunction.xfj(filePath20);
+					fileData20 = EtcFunction.GetBinaryFileData(filePath20);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyu()));
 				}
 				if (File.Exists(filePath21))
 				{
-					fileData21 = EtcFunction.xfj(filePath21);
+					fileData21 = EtcFunction.GetBinaryFileData(filePath21);
 					setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + kk.abyv()));
 				}
 				// Neither a value nor a file was found, so no statement is sent and the call

@@ -15,13 +15,13 @@ namespace EvviZo
 
 		internal static void subSaveRegistry(string key, string name, string value)
 		{
-			global::w.EtcFunction.xhc(key, name, value);
+			global::w.EtcFunction.SetRegistrySetting(key, name, value);
 		}
 
 		// 保存済みのプリンタ設定 (DEVMODE)。無ければ IntPtr.Zero
 		internal static IntPtr getLocalHDevmode(string printerName, string name)
 		{
-			return global::w.EtcFunction.xgt(printerName, name);
+			return global::w.EtcFunction.LoadLayoutFile(printerName, name);
 		}
 	}
 }

@@ -125,11 +125,6 @@ namespace w
 			}
 		}
 
-		internal static byte[] xfj(string path)
-		{
-			return GetBinaryFileData(path);
-		}
-
 		/// <summary>
 		/// Name of this PC.
 		/// </summary>

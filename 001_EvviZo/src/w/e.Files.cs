@@ -95,7 +95,7 @@ namespace w
 		/// <summary>
 		/// 印刷の途中経過を記録する (トレースに時刻付きで書く)
 		/// </summary>
-		internal static void xif(object message)
+		internal static void WriteTrace(object message)
 		{
 			System.Diagnostics.Trace.WriteLine(System.DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss.fff ") + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(message));
 		}

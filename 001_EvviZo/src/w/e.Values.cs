@@ -84,7 +84,7 @@ namespace w
 		}
 
 		// Text of an ABS1231.DLL return code.
-		internal static object xfx(int code)
+		internal static object GetCardReturnCodeText(int code)
 		{
 			return global::w.RewriteCard.getDecordDLLReturnCode(ref code);
 		}

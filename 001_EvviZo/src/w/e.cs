@@ -14,7 +14,7 @@ namespace w
 		/// then a shared fallback subkey, then defaultValue. An empty string stored at either level
 		/// counts as unset and yields defaultValue.
 		/// </summary>
-		static internal string x(string category, string valueName, string defaultValue)
+		static internal string GetRegistrySetting(string category, string valueName, string defaultValue)
 		{
 			string result = "";
 			string subKey = "";
@@ -240,7 +240,7 @@ namespace w
 		/// Saves a setting in two places: first the per-user subkey, then a shared subkey under the
 		/// aber root. An unknown category writes nothing.
 		/// </summary>
-		static internal void xhc(string category, string valueName, string value)
+		static internal void SetRegistrySetting(string category, string valueName, string value)
 		{
 			try
 			{
@@ -460,7 +460,7 @@ namespace w
 		/// Marshal.AllocHGlobal, and the caller owns it and must release it with
 		/// Marshal.FreeHGlobal. IntPtr.Zero means that neither file exists or that reading failed.
 		/// </summary>
-		static internal IntPtr xgt(string name, string layout)
+		static internal IntPtr LoadLayoutFile(string name, string layout)
 		{
 			string path = EtcFunction.c(name, layout);
 			if (!File.Exists(path))
@@ -593,7 +593,7 @@ namespace w
 			else
 			{
 				// For a layout not listed above, this gives the same path as c. In that case the
-				// fallback in xgt tries the same file twice.
+				// fallback in LoadLayoutFile tries the same file twice.
 				text2 = name + Conversions.ToString(global::g.kk.aazi()) + layout + Conversions.ToString(global::g.kk.aazj());
 			}
 

@@ -449,7 +449,7 @@ namespace w
                 intRetCode = CRWLReadData2(ref bytResponse[1], 0x30, 0x31, 0x30, ref bytData[1]);
                 if (intRetCode != 0)
                 {
-                    MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRetCode)),
+                    MessageBox.Show(Conversions.ToString(EtcFunction.GetCardReturnCodeText(intRetCode)),
                                     (string)(g.kk.zzb()),
                                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                 }
@@ -481,7 +481,7 @@ namespace w
                             intRetCode = CRWLCancel(ref bytResponse[1]);
                             if (intRetCode != 0)
                             {
-                                MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRetCode)),
+                                MessageBox.Show(Conversions.ToString(EtcFunction.GetCardReturnCodeText(intRetCode)),
                                                 (string)(g.kk.zzb()),
                                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                             }
@@ -511,7 +511,7 @@ namespace w
                             intRetCode = CRWLEnq(ref bytResponse[1], ref bytData[1]);
                             if (intRetCode != 0)
                             {
-                                MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRetCode)),
+                                MessageBox.Show(Conversions.ToString(EtcFunction.GetCardReturnCodeText(intRetCode)),
                                                 (string)(g.kk.zzb()),
                                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                                 blnError = true;
@@ -636,7 +636,7 @@ namespace w
 
                                         if (intRet != 0)
                                         {
-                                            MessageBox.Show(Conversions.ToString(EtcFunction.xfx(intRet)),
+                                            MessageBox.Show(Conversions.ToString(EtcFunction.GetCardReturnCodeText(intRet)),
                                                             (string)(g.kk.zzb()),
                                                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                                             blnError = true;
