@@ -1,6 +1,6 @@
 /*
  * Stand-in for ABS1231.DLL, the SDK of the rewritable-card reader/writer/printer, written from
- * its callers: the 42 functions declared alike in EvviZo w/v.cs and ValdaVik W/AbsControl.vb.
+ * its callers: the 42 functions declared alike in EvviZo w/RewriteCard.cs and ValdaVik W/AbsControl.vb.
  *
  * Every CRWL* call answers in baResponse[0..2] (RSP1 card position, RSP2 read result, RSP3
  * command state, ASCII '0'..'9' as the callers' RSP* constants say) and returns 0
