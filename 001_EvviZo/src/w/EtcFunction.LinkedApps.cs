@@ -19,7 +19,7 @@ namespace w
     internal partial class EtcFunction
     {
         /// <summary>
-        /// Picks a caption by index 1–4 and by e.rpy 0–2. Any other combination, including index 2
+        /// Picks a caption by index 1–4 and by EtcFunction.rpy 0–2. Any other combination, including index 2
         /// with rpy 2, returns "".
         /// </summary>
         static private string GetCaption(int index)
