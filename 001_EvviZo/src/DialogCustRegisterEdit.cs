@@ -19,7 +19,7 @@ namespace EvviZo
         internal bool is_face_edit;
 
         /// <summary>登録・編集した顧客</summary>
-        internal global::w.a bbp
+        internal global::w.CustomerRecord bbp
         {
             get
             {
@@ -32,7 +32,7 @@ namespace EvviZo
         /// </summary>
         public DialogCustRegisterEdit()
         {
-            this.ObjFormState = new global::w.a();
+            this.ObjFormState = new global::w.CustomerRecord();
             this.mode = MODE_SET_CUSTNUMBER;
             this.Init();
         }
@@ -40,7 +40,7 @@ namespace EvviZo
         /// <summary>
         /// 編集（表示中の顧客の写し）
         /// </summary>
-        internal DialogCustRegisterEdit(global::w.a cust)
+        internal DialogCustRegisterEdit(global::w.CustomerRecord cust)
         {
             this.ObjFormState = cust.mw();
             this.mode = MODE_EDIT_CUSTDATA;
@@ -50,7 +50,7 @@ namespace EvviZo
         /// <summary>
         /// 分割先の顧客の登録（番号は作成済み、内容をここで保存する）
         /// </summary>
-        internal DialogCustRegisterEdit(ref global::w.a cust, bool is_split)
+        internal DialogCustRegisterEdit(ref global::w.CustomerRecord cust, bool is_split)
         {
             this.ObjFormState = cust;
             this.mode = is_split ? MODE_EDIT_CUSTDATA_SPLIT : MODE_EDIT_CUSTDATA;
@@ -2238,7 +2238,7 @@ namespace EvviZo
         // 顧客の内容を画面へ
         private void ShowCustData()
         {
-            global::w.a cust = this.ObjFormState;
+            global::w.CustomerRecord cust = this.ObjFormState;
             this.lbl_new_cust_no.Text = cust.mf;
             this.tbx_custname_family.Text = cust.x;
             this.tbx_custname_first.Text = cust.mh;
@@ -2253,7 +2253,7 @@ namespace EvviZo
         // 画面の内容を顧客へ
         private void ReadCustData()
         {
-            global::w.a cust = this.ObjFormState;
+            global::w.CustomerRecord cust = this.ObjFormState;
             cust.x = this.tbx_custname_family.Text.Trim();
             cust.mh = this.tbx_custname_first.Text.Trim();
             cust.g = this.tbx_custname_family_kana.Text.Trim();
@@ -2267,7 +2267,7 @@ namespace EvviZo
         // 分割先の顧客の内容を保存する
         private bool SaveSplitCustData()
         {
-            global::w.a cust = this.ObjFormState;
+            global::w.CustomerRecord cust = this.ObjFormState;
             string sql = "UPDATE " + global::w.ac.TBL_CUSTDATA + " SET "
                 + global::g.kk.zqk() + " = @x, " + global::g.kk.zql() + " = @mh, "
                 + global::g.kk.aaug() + " = @g, " + global::g.kk.aauh() + " = @c, "
@@ -2312,7 +2312,7 @@ namespace EvviZo
                     return;
                 }
                 number = this.FormatCustNo(number);
-                if (global::w.e.ExistsCustNo(number))
+                if (global::w.EtcFunction.ExistsCustNo(number))
                 {
                     MessageBox.Show("この顧客番号は使われています。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return;
@@ -2404,7 +2404,7 @@ namespace EvviZo
         // 顧客名：長さ（バイト数）とふりがな
         private bool IsNameSizeValid(TextBox box)
         {
-            return global::w.e.GetByteSizeFromString(box.Text) <= 40;
+            return global::w.EtcFunction.GetByteSizeFromString(box.Text) <= 40;
         }
 
         private bool IsKanaValid()
@@ -2424,7 +2424,7 @@ namespace EvviZo
 
         private bool IsOwnerNameValid()
         {
-            return global::w.e.GetByteSizeFromString(this.tbx_owner_name.Text) <= 40;
+            return global::w.EtcFunction.GetByteSizeFromString(this.tbx_owner_name.Text) <= 40;
         }
 
         // 名前を消したら、そのふりがなも消す（読みは IME の変換で足されていくだけなので）
@@ -2462,7 +2462,7 @@ namespace EvviZo
         private void tbx_owner_addr_TextChanged(object sender, EventArgs e) { this.edit_flag = true; }
         private void tbx_owner_name_kana_TextChanged(object sender, EventArgs e)
         {
-            this.lbl_warn_owner_kana.Visible = global::w.e.GetByteSizeFromString(this.tbx_owner_name_kana.Text) > 40;
+            this.lbl_warn_owner_kana.Visible = global::w.EtcFunction.GetByteSizeFromString(this.tbx_owner_name_kana.Text) > 40;
         }
         private void tbx_owner_postcode_KeyDown(object sender, KeyEventArgs e) { this.MoveNextOnEnter(sender, e); }
         private void tbx_owner_postcode_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e) { if (e.KeyCode == Keys.Tab) e.IsInputKey = false; }
@@ -2640,7 +2640,7 @@ namespace EvviZo
             while (this.lbx_blank_customer_no.Items.Count < 20)
             {
                 string text = this.FormatCustNo(Conversions.ToString(number));
-                if (!global::w.e.ExistsCustNo(text))
+                if (!global::w.EtcFunction.ExistsCustNo(text))
                 {
                     this.lbx_blank_customer_no.Items.Add(text);
                 }

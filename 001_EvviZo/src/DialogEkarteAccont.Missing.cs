@@ -45,7 +45,7 @@ namespace EvviZo
 		}
 
 		// load_retuner (Load): the settings an account works with, as the account screen (FormAccount.LoadMasterData) and the
-		// sales entry (w.ae.xU) read them: the spec account setting the details are drawn by, the insurances.
+		// sales entry (w.SalesEntryForm.xU) read them: the spec account setting the details are drawn by, the insurances.
 		private void input_load_common_data()
 		{
 			global::w.ag.LoadSpecAccntSettingFromDB();
@@ -81,11 +81,11 @@ namespace EvviZo
 		// btn_ok_Click (OK): a stored spec is saved only while no other computer holds its lock; else who holds it is told.
 		private bool can_save_spec(int flag_transfer)
 		{
-			if (global::w.e.LockSpec(flag_transfer))
+			if (global::w.EtcFunction.LockSpec(flag_transfer))
 			{
 				return true;
 			}
-			global::w.e.ShowLockingMsg(flag_transfer);
+			global::w.EtcFunction.ShowLockingMsg(flag_transfer);
 			return false;
 		}
 
@@ -110,7 +110,7 @@ namespace EvviZo
 			foreach (TextBox dateBox in new TextBox[] { this.tbx_onsetdate1_pf, this.tbx_onsetdate2_pf })
 			{
 				string err = "";
-				if (dateBox.Text != "" && !global::w.e.a(dateBox.Text, ref err))
+				if (dateBox.Text != "" && !global::w.EtcFunction.a(dateBox.Text, ref err))
 				{
 					MessageBox.Show(err, (string)global::g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					dateBox.Focus();

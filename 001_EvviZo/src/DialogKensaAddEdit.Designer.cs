@@ -927,7 +927,7 @@ namespace EvviZo {
         private System.Collections.Generic.List<System.Collections.ArrayList> list_arrays;
         private System.Collections.Generic.List<string[]> list_newitems;
         public System.Collections.Generic.List<string[]> kensa_data_newitem;
-        private global::w.x setting;
+        private global::w.PetRecord setting;
         private int format_count;
         private int list_index;
         // Teszt adatok
@@ -946,11 +946,11 @@ namespace EvviZo {
         }
 
         private void SetTextBoxEvents(System.Windows.Forms.TextBox d) {
-            d.Enter += new System.EventHandler(global::w.e.ChangeControlBackColor_Enter);
-            d.Enter += new System.EventHandler(global::w.e.a);
-            d.Leave += new System.EventHandler(global::w.e.ChangeControlBackColor_Leave);
-            d.KeyDown += new System.Windows.Forms.KeyEventHandler(global::w.e.EnterKeyChangeTabKey);
-            d.TextChanged += new System.EventHandler(global::w.e.TextBoxTextChangedCheck);
+            d.Enter += new System.EventHandler(global::w.EtcFunction.ChangeControlBackColor_Enter);
+            d.Enter += new System.EventHandler(global::w.EtcFunction.a);
+            d.Leave += new System.EventHandler(global::w.EtcFunction.ChangeControlBackColor_Leave);
+            d.KeyDown += new System.Windows.Forms.KeyEventHandler(global::w.EtcFunction.EnterKeyChangeTabKey);
+            d.TextChanged += new System.EventHandler(global::w.EtcFunction.TextBoxTextChangedCheck);
             d.ImeMode = System.Windows.Forms.ImeMode.Hiragana;
         }
 

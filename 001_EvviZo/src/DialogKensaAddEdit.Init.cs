@@ -572,7 +572,7 @@ namespace EvviZo
 		// 時刻: 時刻として読めるものは HH:mm に揃え、読めないものは消す
 		private void Wh(object sender, EventArgs e)
 		{
-			global::w.e.ChangeControlBackColor_Leave(sender, e);
+			global::w.EtcFunction.ChangeControlBackColor_Leave(sender, e);
 			string text = C1TextBox_kensa_time.Text.Trim();
 			if (text == "")
 			{
@@ -583,7 +583,7 @@ namespace EvviZo
 
 		private void WW(object sender, EventArgs e)
 		{
-			global::w.e.ChangeControlBackColor_Enter(sender, e);
+			global::w.EtcFunction.ChangeControlBackColor_Enter(sender, e);
 			C1TextBox_kensa_time.SelectAll();
 		}
 
@@ -775,7 +775,7 @@ namespace EvviZo
 		/// <summary>
 		/// New blood-test record of the pet on the given day.
 		/// </summary>
-		internal DialogKensaAddEdit(string kensa_date, global::w.x pet)
+		internal DialogKensaAddEdit(string kensa_date, global::w.PetRecord pet)
 		{
 			Init(kensa_date, pet);
 			kensa_id = -1;
@@ -784,13 +784,13 @@ namespace EvviZo
 		/// <summary>
 		/// Edit of the saved blood-test record kensa_id.
 		/// </summary>
-		internal DialogKensaAddEdit(string kensa_date, global::w.x pet, int kensa_id)
+		internal DialogKensaAddEdit(string kensa_date, global::w.PetRecord pet, int kensa_id)
 		{
 			Init(kensa_date, pet);
 			this.kensa_id = kensa_id;
 		}
 
-		private void Init(string kensa_date, global::w.x pet)
+		private void Init(string kensa_date, global::w.PetRecord pet)
 		{
 			dt_exam_format = new System.Data.DataTable();
 			dt_kensa_data = new System.Data.DataTable();
@@ -881,7 +881,7 @@ namespace EvviZo
 				return "";
 			}
 			DateTime day = Information.IsDate(kensa_date) ? Conversions.ToDate(kensa_date) : DateTime.Today;
-			string[] age = global::w.e.GetAgeAndMonth(Conversions.ToDate(birth), day);
+			string[] age = global::w.EtcFunction.GetAgeAndMonth(Conversions.ToDate(birth), day);
 			if (age[0] == "")
 			{
 				return "";

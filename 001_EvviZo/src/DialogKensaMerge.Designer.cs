@@ -79,7 +79,7 @@ namespace EvviZo
 
         private DataTable dtKensaData;
 
-        private global::w.x ownerInfo;
+        private global::w.PetRecord ownerInfo;
 
         private int maxFocusRow;
 
@@ -497,7 +497,7 @@ namespace EvviZo
             maxFocusStyleName = "MaxFocus";
         }
 
-        internal DialogKensaMerge(DataTable dtData, DataTable dtMaster, global::w.x info)
+        internal DialogKensaMerge(DataTable dtData, DataTable dtMaster, global::w.PetRecord info)
         {
             Load += DialogKensaMerge_Load;
             Shown += DialogKensaMerge_Shown;
@@ -641,7 +641,7 @@ namespace EvviZo
             string text = "";
             if (Operators.CompareString(textBox.Text, "", false) != 0)
             {
-                if (global::w.e.a(textBox.Text, ref text))
+                if (global::w.EtcFunction.a(textBox.Text, ref text))
                 {
                     TextBox textBox2 = textBox;
                     DateTime dateTime = Conversions.ToDate(textBox.Text);

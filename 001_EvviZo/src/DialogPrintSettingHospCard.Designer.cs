@@ -392,12 +392,12 @@ namespace EvviZo
 			}
 		}
 
-		internal DialogPrintSettingHospCard(global::w.a client, global::w.x pet, DataRow row)
+		internal DialogPrintSettingHospCard(global::w.CustomerRecord client, global::w.PetRecord pet, DataRow row)
 		{
 			base.Load += new EventHandler(this.DialogPrintSettingHospCard_Load);
 			base.Shown += new EventHandler(this.DialogPrintSettingHospCard_Shown);
-			this.clientData = new global::w.a();
-			this.petData = new global::w.x();
+			this.clientData = new global::w.CustomerRecord();
+			this.petData = new global::w.PetRecord();
 			this.settingRow = null;
 			this.lNumberPages = 2;
 			this.prtName = "";
@@ -423,7 +423,7 @@ namespace EvviZo
 
 		private void btn_next_Click(object sender, EventArgs e)
 		{
-			global::w.e.xif((string)kk.agvb());
+			global::w.EtcFunction.WriteTrace((string)kk.agvb());
 			this.PrintHospCard();
 		}
 
@@ -434,18 +434,18 @@ namespace EvviZo
 
 		private void btn_preview_Click(object sender, EventArgs e)
 		{
-			global::w.e.xif((string)kk.agur());
+			global::w.EtcFunction.WriteTrace((string)kk.agur());
 			this.ShowPreview();
 		}
 
 		private void SaveSetting(string subKeyName)
 		{
-			global::w.e.xhc(subKeyName, global::w.ac.REG_NAME_PRINTERNAME, this.prtName);
-			global::w.e.xhc(subKeyName, global::w.ac.REG_NAME_PAPERNAME, this.paperName);
-			global::w.e.xhc(subKeyName, global::w.ac.wO, Conversions.ToString(this.offsetX) + (string)kk.zae() + Conversions.ToString(this.offsetY));
-			global::w.e.xhc(subKeyName, global::w.ac.REG_NAME_LANDSCAPE, this.landscape);
-			global::w.e.xhc(subKeyName, global::w.ac.REG_NAME_SOURCENAME, this.sourceName);
-			global::w.e.xhc(subKeyName, global::w.ac.REG_NAME_COLOR, this.color);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_PRINTERNAME, this.prtName);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_PAPERNAME, this.paperName);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.wO, Conversions.ToString(this.offsetX) + (string)kk.zae() + Conversions.ToString(this.offsetY));
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_LANDSCAPE, this.landscape);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_SOURCENAME, this.sourceName);
+			global::w.EtcFunction.SetRegistrySetting(subKeyName, global::w.ac.REG_NAME_COLOR, this.color);
 		}
 
 		private void PrintHospCard()
@@ -489,10 +489,10 @@ namespace EvviZo
 			IntPtr handle = IntPtr.Zero;
 			try
 			{
-				global::w.e.xif((string)kk.aguu());
+				global::w.EtcFunction.WriteTrace((string)kk.aguu());
 				PrintDocument document = xnp.Document;
 				document.PrinterSettings.PrinterName = this.prtName;
-				handle = global::w.e.xgt(this.prtName, xoq);
+				handle = global::w.EtcFunction.LoadLayoutFile(this.prtName, xoq);
 				bool flag = handle != IntPtr.Zero;
 				if (flag)
 				{
@@ -554,11 +554,11 @@ namespace EvviZo
 				Margins margins = new Margins(0, 0, 0, 0);
 				document.DefaultPageSettings.Margins = margins;
 				document.PrinterSettings.DefaultPageSettings.Margins = margins;
-				global::w.e.xif((string)kk.aguv());
-				global::w.e.xif((string)kk.ahnd());
+				global::w.EtcFunction.WriteTrace((string)kk.aguv());
+				global::w.EtcFunction.WriteTrace((string)kk.ahnd());
 				document.Print();
-				global::w.e.xif((string)kk.almk());
-				global::w.e.xif((string)kk.aoht());
+				global::w.EtcFunction.WriteTrace((string)kk.almk());
+				global::w.EtcFunction.WriteTrace((string)kk.aoht());
 			}
 			catch (Exception ex)
 			{
@@ -687,7 +687,7 @@ namespace EvviZo
 				bool flag8 = this.petData.abe.Count > 0;
 				if (flag8)
 				{
-					global::w.w photo = this.petData.abe[checked(this.petData.abe.Count - 1)];
+					global::w.FaceImage photo = this.petData.abe[checked(this.petData.abe.Count - 1)];
 					string text2 = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)kk.aaqs() + Conversions.ToString(photo.a) + (string)kk.aaqr());
 					bool flag9 = File.Exists(text2);
 					if (flag9)
@@ -814,7 +814,7 @@ namespace EvviZo
 
 		private float TextWidthTwips(string text, Font font)
 		{
-			return (float)global::w.e.GetTextPixel(text, font) * 15f;
+			return (float)global::w.EtcFunction.GetTextPixel(text, font) * 15f;
 		}
 
 		private FormPrintPreview m_frmpreview
@@ -913,9 +913,9 @@ namespace EvviZo
 		[AccessedThroughProperty("Label3")]
 		private Label _Label3;
 
-		private global::w.a clientData;
+		private global::w.CustomerRecord clientData;
 
-		private global::w.x petData;
+		private global::w.PetRecord petData;
 
 		private DataRow settingRow;
 

@@ -15,7 +15,7 @@ namespace EvviZo
 			Pay();
 		}
 
-		// 会計の確定: 明細があり負担額が負でないことを確かめ (w.ae の登録と同じ確認)、会計の内容を確かめてから書く
+		// 会計の確定: 明細があり負担額が負でないことを確かめ (w.SalesEntryForm の登録と同じ確認)、会計の内容を確かめてから書く
 		private void Pay()
 		{
 			if (!ConfirmAccount())
@@ -75,7 +75,7 @@ namespace EvviZo
 		private void btn_ins_setting_Click(object sender, EventArgs e)
 		{
 			string date = _tbx_consultdate.Text;
-			switch (global::w.e.GetInsType(kuf.ins_plancode))
+			switch (global::w.EtcFunction.GetInsType(kuf.ins_plancode))
 			{
 				case global::w.ac.InsuranceType.Anicom:
 					new DialogInsAnicom(kuf, kub, date, date, false).ShowDialog(this);

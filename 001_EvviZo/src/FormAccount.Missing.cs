@@ -8,7 +8,7 @@ namespace EvviZo
 	{
 		// Members the pieces call that no piece of the class holds; each names its callers (and, for a
 		// handler, the control of FormAccount.Designer.cs it is wired to). Those the screen's controls reach
-		// do what their callers ask, as their twins in the single and the multi account (w.ae) do; the
+		// do what their callers ask, as their twins in the single and the multi account (w.SalesEntryForm) do; the
 		// ones that come only after the spec's tables are read throw NotSupportedException. The open/close
 		// labels of the deposit and payment edits show and hide their edit panels (BillingForm names them
 		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
@@ -587,7 +587,7 @@ namespace EvviZo
 		}
 
 		// IsAccountPrinterReady
-		private global::w.W wlu()
+		private global::w.SpecSheetSetting wlu()
 		{
 			throw new NotSupportedException("FormAccount.wlu");
 		}
@@ -691,7 +691,7 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormAccount.GetAccount");
 		}
-		// __n4e07408562bedb8b60ce05c1 (after w.e.xhr)
+		// __n4e07408562bedb8b60ce05c1 (after w.EtcFunction.xhr)
 		private void J(string p0)
 		{
 			throw new NotSupportedException("FormAccount.J");

@@ -656,7 +656,7 @@ namespace EvviZo
 		}
 
 		// UpdateVitalCommand
-		private void LockCheckAnotherLock(string p0, ref w.a p1)
+		private void LockCheckAnotherLock(string p0, ref w.CustomerRecord p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.LockCheckAnotherLock");
 		}
@@ -710,7 +710,7 @@ namespace EvviZo
 		}
 
 		// a
-		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
+		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
@@ -867,7 +867,7 @@ namespace EvviZo
 		// exams' links open theirs (wQ, we)
 		private void u(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -952,7 +952,7 @@ namespace EvviZo
 		// v, FilariaExamAdd_FormClosing, wva
 		private void wa(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1017,7 +1017,7 @@ namespace EvviZo
 		// day is read again once it is saved, as the SOAP entry does
 		private void wi(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1067,7 +1067,7 @@ namespace EvviZo
 		// t: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
 		private void wm(int p0)
 		{
-			if (!global::w.e.CheckLicense(true))
+			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
@@ -1154,7 +1154,7 @@ namespace EvviZo
 		}
 
 		// a
-		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.fd p1)
+		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}

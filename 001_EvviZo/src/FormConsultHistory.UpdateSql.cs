@@ -138,7 +138,7 @@ namespace EvviZo
 		private bool CanLockKarte(int Ident, string pid, string orgCid)
 		{
 			bool flag;
-			switch (global::w.e.xet())
+			switch (global::w.EtcFunction.xet())
 			{
 				case global::w.ac.ProductType.Light:
 				case global::w.ac.ProductType.Standard:
@@ -146,21 +146,21 @@ namespace EvviZo
 					break;
 				default:
 					bool flag2 = false;
-					if (global::w.e.a(Ident, pid, orgCid))
+					if (global::w.EtcFunction.a(Ident, pid, orgCid))
 					{
 						flag2 = true;
 					}
 					else
 					{
 						string fac = "";
-						if (global::w.e.a(Ident, pid, orgCid, ref fac))
+						if (global::w.EtcFunction.a(Ident, pid, orgCid, ref fac))
 						{
 							DialogEkarteLock dialogEkarteLock = new DialogEkarteLock(fac, this.mta.c);
 							dialogEkarteLock.ShowDialog(this);
 							if (dialogEkarteLock.but)
 							{
-								global::w.e.xgd(Ident, pid, orgCid);
-								flag2 = global::w.e.w(Ident, pid, orgCid);
+								global::w.EtcFunction.xgd(Ident, pid, orgCid);
+								flag2 = global::w.EtcFunction.w(Ident, pid, orgCid);
 							}
 							else
 							{
@@ -169,7 +169,7 @@ namespace EvviZo
 						}
 						else
 						{
-							flag2 = global::w.e.w(Ident, pid, orgCid);
+							flag2 = global::w.EtcFunction.w(Ident, pid, orgCid);
 						}
 					}
 					flag = flag2;
@@ -250,7 +250,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private void LoadPhotoThumbnail(DataRow dr, FormConsultHistory.fd fd)
+		private void LoadPhotoThumbnail(DataRow dr, FormConsultHistory.ThumbnailFrame fd)
 		{
 			string text = Conversions.ToString(dr["photo"]);
 			string path = global::w.ac.PATH_DATA_TREATMENT_DIR + @"\" + text;
@@ -307,7 +307,7 @@ namespace EvviZo
 					}
 					if (flag)
 					{
-						value = global::w.e.GetShootDate(path);
+						value = global::w.EtcFunction.GetShootDate(path);
 						DateTime creationTime = System.IO.File.GetCreationTime(path);
 						value2 = creationTime.ToString("yyyyMMdd");
 						Bitmap bitmap = this.wwk(dr);
@@ -395,7 +395,7 @@ namespace EvviZo
 			}
 		}
 
-		private void LoadMovieThumbnail(DataRow dr, FormConsultHistory.fd fd)
+		private void LoadMovieThumbnail(DataRow dr, FormConsultHistory.ThumbnailFrame fd)
         {
             fd.Perforation = true;
 

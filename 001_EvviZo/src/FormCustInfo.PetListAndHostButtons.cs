@@ -16,7 +16,7 @@ namespace EvviZo
     {
         private void ntf(string custId, bool includeAll = false)
         {
-            global::w.e.xgr(custId);
+            global::w.EtcFunction.xgr(custId);
             try
             {
                 this.nqv.Clear();
@@ -47,7 +47,7 @@ namespace EvviZo
                     this.nta = dtnpd.Copy();
                     foreach (DataRow row in dtnpd.Select((string)kk.adtv() + custId + (string)kk.ydw()))
                     {
-                        global::w.x pet = new global::w.x();
+                        global::w.PetRecord pet = new global::w.PetRecord();
                         pet.w = Conversions.ToInteger(row[(string)kk.yha()]);
                         pet.aam = Conversions.ToInteger((row[(string)kk.abrv()] is DBNull) ? "" : row[(string)kk.abrv()].ToString());
                         pet.aan = (row[(string)kk.aauf()] is DBNull) ? "" : row[(string)kk.aauf()].ToString();
@@ -129,7 +129,7 @@ namespace EvviZo
                 string transitionUserID = this.nsu;
                 int version = -1;
                 decimal totalServiceUnits = this.nsl;
-                global::w.e.UpdateVitaCR_VFile_PetInf(nextItemSerialNumberInTransition, transitionUserID, version, (string)kk.akwa(), (string)kk.akwb(), (string)kk.afnk(), "", "", totalServiceUnits);
+                global::w.EtcFunction.UpdateVitaCR_VFile_PetInf(nextItemSerialNumberInTransition, transitionUserID, version, (string)kk.akwa(), (string)kk.akwb(), (string)kk.afnk(), "", "", totalServiceUnits);
             }
             catch (System.Exception exception1)
             {

@@ -28,7 +28,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペット情報をデータベースに登録する。 </summary>
-        private bool InsertPetData(w.x fe_cust_split)
+        private bool InsertPetData(w.PetRecord fe_cust_split)
         {
             bool functionReturnValue = false;
 
@@ -240,7 +240,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペット情報の変更を、データベースに反映する。 </summary>
-        private bool UpdatePetData(w.x fe_cust_split)
+        private bool UpdatePetData(w.PetRecord fe_cust_split)
         {
             bool functionReturnValue = false;
 
@@ -288,7 +288,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペットの情報をデータベースに登録する。 </summary>
-        private void InsertSpecData(w.x fe_cust_split)
+        private void InsertSpecData(w.PetRecord fe_cust_split)
         {
             try
             {
@@ -335,8 +335,8 @@ namespace EvviZo
             bool is_only_1_pet = nqv.Count == 1;
 
             // 現在表示している顧客の情報
-            w.a fm_cust_current = nqt.mw();
-            w.x fe_pet_selected = nqu.Clone();
+            w.CustomerRecord fm_cust_current = nqt.mw();
+            w.PetRecord fe_pet_selected = nqu.Clone();
 
             // - - - - - - - - - - - - - - - - - -
 
@@ -374,7 +374,7 @@ namespace EvviZo
                 AddCustNo(customer_no_splitdest);
 
                 // ・　共通
-                w.a fm_cust_split = new w.a();
+                w.CustomerRecord fm_cust_split = new w.CustomerRecord();
                 fm_cust_split.mf = customer_no_splitdest;  // 顧客番号
                 fm_cust_split.w = GetCustomerId(customer_no_splitdest); // 顧客ID
 
@@ -416,7 +416,7 @@ namespace EvviZo
 
                             if (global::w.ag.xis())
                             {
-                                global::w.e.xfb(customer_no_split);
+                                global::w.EtcFunction.xfb(customer_no_split);
                             }
                             __na9c7d3f3c1a0267175cb4b6f(customer_id_split);
                         }
@@ -450,7 +450,7 @@ namespace EvviZo
                     this.a(nqt, nqv);
 
                     // 顧客情報が空だが、物理的には残っていた場合
-                    if (global::w.e.IsCustEmpty())
+                    if (global::w.EtcFunction.IsCustEmpty())
                     {
                         // 除外したままウィンドウを戻すと、空の顧客情報の編集を行う内部処理が
                         // 立ち上がりエラーが起きるので、メニューも含めて全て閉じる
@@ -463,7 +463,7 @@ namespace EvviZo
                     }
 
                     // 残りのお客様がいる場合
-                    global::w.e.ShowNotice(global::g.kk.alxh());
+                    global::w.EtcFunction.ShowNotice(global::g.kk.alxh());
                     recent_w = FindPrecedingCustNo(fm_cust_current.mf);
                     SetCustDetail(recent_w);
 
@@ -475,9 +475,9 @@ namespace EvviZo
                 // 移動または分割
                 else
                 {
-                    this.a(fm_cust_current, new List<w.x>());
+                    this.a(fm_cust_current, new List<w.PetRecord>());
 
-                    global::w.e.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
+                    global::w.EtcFunction.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
                 }
 
                 System.Data.SqlClient.SqlConnection cn2 = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
@@ -506,7 +506,7 @@ namespace EvviZo
         }
 
 
-        private bool ConfirmExcludedPet(w.x fe_exclude)
+        private bool ConfirmExcludedPet(w.PetRecord fe_exclude)
         {
             bool functionReturnValue = true;
 
@@ -597,7 +597,7 @@ namespace EvviZo
         ///     お客様番号変更チェック。 </summary>
         /// <param name="fm_cust">
         ///     顧客情報型。 </param>
-        private bool IsCustomerNoUnchanged(w.a fm_cust)
+        private bool IsCustomerNoUnchanged(w.CustomerRecord fm_cust)
         {
             bool functionReturnValue = false;
 
@@ -636,7 +636,7 @@ namespace EvviZo
 
         /// <summary>
         ///     ペットの登録値が変更されていないかをチェック。 </summary>
-        private bool IsPetValueUnchanged(w.x fe_pet)
+        private bool IsPetValueUnchanged(w.PetRecord fe_pet)
         {
             bool functionReturnValue = false;
 
@@ -711,8 +711,8 @@ namespace EvviZo
         /// </summary>
         private void ShowNoticeForm(string custno)
         {
-            global::w.e.frm_notice = new FormNotice(custno);
-            global::w.e.frm_notice.Show();
+            global::w.EtcFunction.frm_notice = new FormNotice(custno);
+            global::w.EtcFunction.frm_notice.Show();
             Activate(); // うしろに下がるエラーを抑止する
         }
 
@@ -721,12 +721,12 @@ namespace EvviZo
         ///     通知ウィンドウを閉じる。 </summary>
         private void CloseNoticeForm()
         {
-            if (global::w.e.frm_notice == null)
+            if (global::w.EtcFunction.frm_notice == null)
                 return;
 
-            global::w.e.frm_notice.Close();
-            global::w.e.frm_notice.Dispose();
-            global::w.e.frm_notice = null;
+            global::w.EtcFunction.frm_notice.Close();
+            global::w.EtcFunction.frm_notice.Dispose();
+            global::w.EtcFunction.frm_notice = null;
         }
 
         /// <summary>
@@ -788,7 +788,7 @@ namespace EvviZo
         private void RegisterPetImage(string str_path)
         {
             // ライトバージョンは画像機能実装なし
-            if (global::w.e.xet() == global::w.ac.ProductType.Light)
+            if (global::w.EtcFunction.xet() == global::w.ac.ProductType.Light)
             {
                 // 情報画面の更新
                 wb(str_path);
@@ -815,7 +815,7 @@ namespace EvviZo
                 }
             }
 
-            Image image = global::w.e.CreateImage(str_path);
+            Image image = global::w.EtcFunction.CreateImage(str_path);
 
             // 本日の日付を取得
             DateTime current_today = Microsoft.VisualBasic.DateAndTime.Now;
@@ -854,7 +854,7 @@ namespace EvviZo
 
                 System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
                 int int_No;
-                w.w fe_face;
+                w.FaceImage fe_face;
                 try
                 {
                     System.Data.SqlClient.SqlCommand cm = new System.Data.SqlClient.SqlCommand(sb.ToString(), cn);
@@ -866,7 +866,7 @@ namespace EvviZo
                     int_No = Conversions.ToInteger(cm.ExecuteScalar());
 
                     // 画像管理モジュールの更新
-                    fe_face = new w.w();
+                    fe_face = new w.FaceImage();
                     fe_face.a = int_No;
                     fe_face.mz = int_ctn;
                     fe_face.my = nqu.aao;

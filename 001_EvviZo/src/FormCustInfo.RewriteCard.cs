@@ -12,7 +12,7 @@ namespace EvviZo
 {
     public partial class FormCustInfo : System.Windows.Forms.Form
     {
-        private void WriteRewriteCard(global::w.a cardData, global::w.x customer, string reserveDate, string reserveTime, string reserveNote)
+        private void WriteRewriteCard(global::w.CustomerRecord cardData, global::w.PetRecord customer, string reserveDate, string reserveTime, string reserveNote)
         {
             System.Collections.IEnumerator rows = default;
             short deviceType = default;
@@ -152,8 +152,8 @@ namespace EvviZo
             else
             {
                 Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                global::w.v.sBln_RWInitFlag = false;
-                global::w.v.sBln_RWCancel = false;
+                global::w.RewriteCard.sBln_RWInitFlag = false;
+                global::w.RewriteCard.sBln_RWCancel = false;
                 global::w.ag.xju();
                 switch (deviceKind - 1)
                 {
@@ -192,11 +192,11 @@ namespace EvviZo
                         }
                 }
 
-                initResult = global::w.v.setInitReWriteABS(deviceType);
+                initResult = global::w.RewriteCard.setInitReWriteABS(deviceType);
                 Cursor = System.Windows.Forms.Cursors.Default;
             }
 
-            if (global::w.v.sBln_RWInitFlag)
+            if (global::w.RewriteCard.sBln_RWInitFlag)
             {
                 DialogRewriteRW rewriteDialog;
                 if (Operators.CompareString(nextReserve, "", false) == 0)
@@ -219,12 +219,12 @@ namespace EvviZo
             }
             else if (initResult != 0)
             {
-                string message = Conversions.ToString(global::w.e.xfx(initResult));
+                string message = Conversions.ToString(global::w.EtcFunction.GetCardReturnCodeText(initResult));
                 MessageBox.Show(message, (string)global::g.kk.zzb(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
         }
 
-        private string GetNextReserveInfo(string target, global::w.x customer)
+        private string GetNextReserveInfo(string target, global::w.PetRecord customer)
         {
             string result = "";
             int petIndex;
@@ -253,7 +253,7 @@ namespace EvviZo
                     }
                     else
                     {
-                        result = global::w.e.a(petIndex, petCode, true);
+                        result = global::w.EtcFunction.a(petIndex, petCode, true);
                     }
                 }
                 else
@@ -282,7 +282,7 @@ namespace EvviZo
                             pet = (System.Data.DataRow)rows.Current;
                             rowPetIndex = Conversions.ToInteger(pet[(string)global::g.kk.yha()]);
                             rowPetCode = Conversions.ToString(pet[(string)global::g.kk.yhm()]);
-                            info = global::w.e.a(rowPetIndex, rowPetCode, true);
+                            info = global::w.EtcFunction.a(rowPetIndex, rowPetCode, true);
                             if (Operators.CompareString(info.Replace((string)global::g.kk.ypl(), ""), "", false) != 0)
                             {
                                 infos.Add(info);
@@ -419,11 +419,11 @@ namespace EvviZo
             }
             finally
             {
-                global::w.e.xfq(path);
+                global::w.EtcFunction.xfq(path);
             }
         }
 
-        internal void HandleNotice(global::w.W notice)
+        internal void HandleNotice(global::w.SpecSheetSetting notice)
         {
         }
 

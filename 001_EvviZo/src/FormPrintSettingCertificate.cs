@@ -2130,8 +2130,8 @@ namespace EvviZo
 		private List<string> ky_another_formats;
 		private string StrRepDirector;
 		internal bool CanDelete;
-		private w.a DrCustomer;
-		private w.x DrPet;
+		private w.CustomerRecord DrCustomer;
+		private w.PetRecord DrPet;
 		private bool flg_dukan;
 		internal bool flg_fk;
 		internal bool flg_vaccinated;
@@ -2171,7 +2171,7 @@ namespace EvviZo
 		/// Used when the caller passes the representative, deputy and flag directly. The other
 		/// constructor reads them from a card row instead.
 		/// </summary>
-		internal FormPrintSettingCertificate(int job_title, string strDir, string instrRepDr, bool flg_injection_no, w.a customer, w.x pet)
+		internal FormPrintSettingCertificate(int job_title, string strDir, string instrRepDr, bool flg_injection_no, w.CustomerRecord customer, w.PetRecord pet)
 		{
 			// The handlers are attached before InitializeComponent, so they are in place before
 			// the form can load or show.
@@ -2223,7 +2223,7 @@ namespace EvviZo
 		/// Builds the same state as the other constructor, but takes the deputy, representative and
 		/// flags from the columns of dr_card.
 		/// </summary>
-		internal FormPrintSettingCertificate(int job_title, w.a customer, w.x pet, DataRow dr_card)
+		internal FormPrintSettingCertificate(int job_title, w.CustomerRecord customer, w.PetRecord pet, DataRow dr_card)
 		{
 			Load += FormPrintSettingCertificate_Load;
 			Shown += FormPrintSettingCertificate_Shown;
@@ -2468,7 +2468,7 @@ namespace EvviZo
 					lbl.Text = "";
 					return;
 				}
-				string[] age = global::w.e.GetAgeAndMonth(Conversions.ToDate(birth));
+				string[] age = global::w.EtcFunction.GetAgeAndMonth(Conversions.ToDate(birth));
 				// When the first element of the age pair equals the compared value, only the month
 				// part is shown. Otherwise both elements are joined.
 				if (Operators.CompareString(age[0], (string)global::g.kk.ylh(), false) == 0)
@@ -2514,12 +2514,12 @@ namespace EvviZo
 		private void SavePrintSettings()
 		{
 			string key = global::w.ac.pm;
-			global::w.e.xhc(key, global::w.ac.REG_NAME_PRINTERNAME, printer_name);
-			global::w.e.xhc(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
-			global::w.e.xhc(key, global::w.ac.wO, Conversions.ToString(offset_x) + (string)global::g.kk.zae() + Conversions.ToString(offset_y));
-			global::w.e.xhc(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
-			global::w.e.xhc(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
-			global::w.e.xhc(key, global::w.ac.REG_NAME_COLOR, print_color);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_PRINTERNAME, printer_name);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_PAPERNAME, paper_name);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.wO, Conversions.ToString(offset_x) + (string)global::g.kk.zae() + Conversions.ToString(offset_y));
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_LANDSCAPE, print_landscape);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_SOURCENAME, print_msource);
+			global::w.EtcFunction.SetRegistrySetting(key, global::w.ac.REG_NAME_COLOR, print_color);
 		}
 
 		/// <summary>

@@ -31,7 +31,7 @@ namespace EvviZo
 			if (box.Text != "" && Operators.CompareString(box.Text, this._beforeOnsetDateText, false) != 0)
 			{
 				string err = "";
-				if (!global::w.e.a(box.Text, ref err))
+				if (!global::w.EtcFunction.a(box.Text, ref err))
 				{
 					MessageBox.Show(err, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					box.Text = this._beforeOnsetDateText;
@@ -222,7 +222,7 @@ namespace EvviZo
 			}
 		}
 
-		// 料金の一覧 (BeforeSelChange): 選ぶ行が変わる前にツールチップを消す (w.ae の明細の一覧と同じ)
+		// 料金の一覧 (BeforeSelChange): 選ぶ行が変わる前にツールチップを消す (w.SalesEntryForm の明細の一覧と同じ)
 		private void w(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
 		{
 			if (this._contentsTooltip != null)
@@ -514,7 +514,7 @@ namespace EvviZo
 
 		// 明細の写し: 明細の行と、明細書のカルテ番号・飼い主・ペット・病名 (ペット保険の欄、空ならアニコム・iPet の欄)
 		// (貼り付けの確認に出す)
-		internal static void CopyDetails(Control owner, C1FlexGrid grid, string karteNo, global::w.a account, string petName, TextBox[] diagnosisBoxes)
+		internal static void CopyDetails(Control owner, C1FlexGrid grid, string karteNo, global::w.CustomerRecord account, string petName, TextBox[] diagnosisBoxes)
 		{
 			_copiedDetails.Clear();
 			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)

@@ -590,7 +590,7 @@ namespace w
         internal virtual Label lbl_msg3_cap { get; [MethodImpl(MethodImplOptions.Synchronized)] set; }
         public ac.DataSet_SpecIns ds_ins;
         public bool is_registered;
-        private x frm_car;
+        private PetRecord frm_car;
         private string min_ins_date_text;
         private string initial_date_text1;
         private string max_ins_date_text;
@@ -652,7 +652,7 @@ namespace w
         /// takes a member row and leaves ds_ins null, so the handlers that use ds_ins need this
         /// one.
         /// </summary>
-        internal ad(ac.DataSet_SpecIns _data, x _frm_car, string _min_ins_date, string _max_ins_date, int _session_limit)
+        internal ad(ac.DataSet_SpecIns _data, PetRecord _frm_car, string _min_ins_date, string _max_ins_date, int _session_limit)
         {
             Load += ad_Load;
             Shown += ad_Shown;
@@ -1132,10 +1132,10 @@ namespace w
                 read_web_result_file();
                 // A status other than the expected value is treated as a failed connection and
                 // switches the dialog to manual entry through set_web_failed.
-                string web = global::w.e.F(web_data, key_web_status);
+                string web = global::w.EtcFunction.F(web_data, key_web_status);
                 if ((Operators.CompareString(web, (string)global::g.kk.adtb(), false) == 0))
                 {
-                    string WebResult = global::w.e.F(web_data, key_web_result);
+                    string WebResult = global::w.EtcFunction.F(web_data, key_web_result);
                     if ((Operators.CompareString(WebResult, (string)global::g.kk.adtb(), false) == 0))
                     {
                         show_web_data();
@@ -1225,8 +1225,8 @@ namespace w
             lbl_url_yahoo.Visible = true;
             if (ag.xks())
             {
-                global::w.e.rqk = (string)global::g.kk.awtl();
-                global::w.e.rql = (string)global::g.kk.awtm();
+                global::w.EtcFunction.rqk = (string)global::g.kk.awtl();
+                global::w.EtcFunction.rql = (string)global::g.kk.awtm();
             }
 
             update_account_form();

@@ -65,22 +65,22 @@ namespace w
         // keeps beside the cash drawer's, the line settings the master program's card test uses.
         internal static void xju()
         {
-            string port = e.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_REWRITE, "");
+            string port = EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_REWRITE, "");
             port = port.ToUpper().Replace("COM", "");
-            v.ComParaRW.Port = Versioned.IsNumeric(port) ? Conversions.ToInteger(port) : 0;
-            v.ComParaRW.Baudrate = 38400;
-            v.ComParaRW.Length = 8;
-            v.ComParaRW.Parity = 1;
-            v.ComParaRW.StopBit = 1;
-            v.ComParaRW.TimeOut = 10000;
-            v.ComParaRW.Retry = 3;
-            v.ComParaRW.ComRetry = 3;
+            RewriteCard.ComParaRW.Port = Versioned.IsNumeric(port) ? Conversions.ToInteger(port) : 0;
+            RewriteCard.ComParaRW.Baudrate = 38400;
+            RewriteCard.ComParaRW.Length = 8;
+            RewriteCard.ComParaRW.Parity = 1;
+            RewriteCard.ComParaRW.StopBit = 1;
+            RewriteCard.ComParaRW.TimeOut = 10000;
+            RewriteCard.ComParaRW.Retry = 3;
+            RewriteCard.ComParaRW.ComRetry = 3;
         }
 
         // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.
         internal static int DeviceMode()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
         }
 
         internal static int PrimaryDeviceMode()
@@ -90,13 +90,13 @@ namespace w
 
         internal static int SecondaryDeviceMode()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
         }
 
         // Days of calling history the main window lists.
         internal static int HistoryDays()
         {
-            return Conversions.ToInteger(e.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
         }
     }
 }

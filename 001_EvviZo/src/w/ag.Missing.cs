@@ -18,7 +18,7 @@ namespace w
 			throw new System.NotSupportedException("w.ag.a(string)");
 		}
 
-		// Master loads of FormAccount.LoadMasterData and w.ae.xU.
+		// Master loads of FormAccount.LoadMasterData and w.SalesEntryForm.xU.
 		internal static void rsz()
 		{
 			throw new System.NotSupportedException("w.ag.rsz");
