@@ -7,7 +7,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
-    // The fee item aggregation screen (its other piece is _ShinchokuClosing_MiniView.cs): its handlers, the output of
+    // The fee item aggregation screen (its other piece is FormBizRyokinAggr.cs): its handlers, the output of
     // its result, and its controls (InitializeComponent).
     public partial class FormBizRyokinAggr
     {

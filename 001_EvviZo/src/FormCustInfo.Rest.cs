@@ -3020,7 +3020,7 @@ namespace EvviZo
 		}
 
 		// The second SQL the sales entry (ae.SaveSales) and InsertSpec build for a
-		// sale, after F(row) of FormCustInfo___.cs (the piece names it g, which the namespace g hides in this class). No
+		// sale, after F(row) of FormCustInfo.SalesSpecText.cs (the piece names it g, which the namespace g hides in this class). No
 		// piece holds its text: it throws NotSupportedException.
 		internal string GetSalesRecordSql(int recordId, DataRow salesRow)
 		{

@@ -191,7 +191,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.ovc");
 		}
 
-		// WriteDmText (Kyoken; the piece names it x, which the type w.x hides)
+		// WriteDmText (Kyoken; the piece names it x)
 		private void WriteDmText_Kyoken(string text, DataTable table)
 		{
 			throw new NotSupportedException("FormDM.WriteDmText_Kyoken");
@@ -227,7 +227,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.Q");
 		}
 
-		// WriteDmText (PickUp; the piece names it W, which the type w.W hides)
+		// WriteDmText (PickUp; the piece names it W)
 		private void WriteDmText_PickUp(string text, DataTable table)
 		{
 			throw new NotSupportedException("FormDM.WriteDmText_PickUp");
@@ -239,7 +239,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.r");
 		}
 
-		// WriteDmDetail (the piece names it e, which the type w.e hides)
+		// WriteDmDetail (the piece names it e)
 		private void WriteDmDetail_Filaria(string text, DataTable table)
 		{
 			throw new NotSupportedException("FormDM.WriteDmDetail_Filaria");
@@ -251,7 +251,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.__n2c624232cdd221771294dfbb");
 		}
 
-		// WriteDmDetail (the piece names it v, which the type w.v hides)
+		// WriteDmDetail (the piece names it v)
 		private void WriteDmDetail_Nomi(string text, DataTable table)
 		{
 			throw new NotSupportedException("FormDM.WriteDmDetail_Nomi");

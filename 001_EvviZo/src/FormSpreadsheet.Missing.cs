@@ -168,7 +168,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormSpreadsheet.W");
 		}
 
-		// v (the piece names it e, which the type w.e hides)
+		// v (the piece names it e)
 		private C1.C1Report.C1Report BuildReport_e(string filename, DialogPrintSettingSpreadSheet setting)
 		{
 			throw new NotSupportedException("FormSpreadsheet.BuildReport_e");

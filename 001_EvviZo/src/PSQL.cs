@@ -3,7 +3,7 @@ using System;
 namespace EvviZo
 {
 	/// <summary>
-	/// The column index table of the sales rows FormCustInfo___.cs reads (F(row): the spec text of a sales row) and the
+	/// The column index table of the sales rows FormCustInfo.SalesSpecText.cs reads (F(row): the spec text of a sales row) and the
 	/// date key format of the sales operation table. The indexes throw
 	/// NotSupportedException.
 	/// </summary>

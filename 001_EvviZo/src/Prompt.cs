@@ -1,7 +1,7 @@
 namespace EvviZo
 {
 	/// <summary>
-	/// The date formats FormCustInfo___.cs writes into a sales row's spec text, named by their pattern; the one with
+	/// The date formats FormCustInfo.SalesSpecText.cs writes into a sales row's spec text, named by their pattern; the one with
 	/// separators uses the date separator of the program's other dates.
 	/// </summary>
 	internal static class Prompt

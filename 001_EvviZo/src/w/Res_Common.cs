@@ -3,7 +3,7 @@ using System;
 namespace w
 {
 	/// <summary>
-	/// The column names, SQL conditions, formats, coupon texts and captions that w.e (the customer display and the
+	/// The column names, SQL conditions, formats, coupon texts and captions that w.EtcFunction (the customer display and the
 	/// reminder/coupon texts) reads: the pet's key condition, the due-date column of the vaccine, filaria and flea rows,
 	/// the vaccine kinds (A, B and rabies) and the display's second line. The members with generated names are hidden
 	/// text; they refuse.

@@ -3,7 +3,7 @@ using System;
 namespace w
 {
 	/// <summary>
-	/// The readable table of the messages that w.e (the customer display and the
+	/// The readable table of the messages that w.EtcFunction (the customer display and the
 	/// reminder/coupon texts) reads. Their texts are hidden (Korean names): reading one throws NotSupportedException.
 	/// </summary>
 	internal static class Res_MSG

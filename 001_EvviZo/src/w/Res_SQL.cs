@@ -1,7 +1,7 @@
 namespace w
 {
 	/// <summary>
-	/// The SQL pieces of the reminder date queries that w.e (the customer display and the reminder/coupon texts)
+	/// The SQL pieces of the reminder date queries that w.EtcFunction (the customer display and the reminder/coupon texts)
 	/// builds: the pet's reservations, vaccines, filaria and flea preventions whose due date (CHDT, or RECHDT for a
 	/// pet that came again) is today or later, earliest first.
 	/// </summary>

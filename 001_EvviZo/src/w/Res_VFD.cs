@@ -1,7 +1,7 @@
 namespace w
 {
 	/// <summary>
-	/// The customer display text that w.e shows when the display program ends with "not supported".
+	/// The customer display text that w.EtcFunction shows when the display program ends with "not supported".
 	/// </summary>
 	internal static class Res_VFD
 	{

@@ -1,6 +1,6 @@
 namespace w
 {
-	// The fields of the sales-entry form: the controls its wrappers (ae.cs) stand for and the state the
+	// The fields of the sales-entry form: the controls its wrappers (SalesEntryForm.cs) stand for and the state the
 	// constructor sets (declaration order as the short names run, htr ... hzd), and its designer part wit(),
 	// which the constructor calls after setting the state. The controls are placed in two columns; their
 	// captions and contents are set by the code when the sale is shown.

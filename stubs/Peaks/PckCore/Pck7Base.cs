@@ -1,4 +1,4 @@
-// Stand-in for the maker's PCK7Base and PCK7BaseLib libraries: EvviZo's FormBizRyokinAggr (_ShinchokuClosing_MiniView.cs)
+// Stand-in for the maker's PCK7Base and PCK7BaseLib libraries: EvviZo's FormBizRyokinAggr (FormBizRyokinAggr.cs)
 // imports both and uses DateValidator.CheckDateMode (a typed date checked, the reason given back) and dc.k_title_error
 // (the caption of its error dialogs).
 namespace PCK7Base

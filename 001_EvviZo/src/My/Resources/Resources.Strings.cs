@@ -33,7 +33,7 @@ namespace EvviZo.My.Resources
 		}
 
 		// Readable entries the e-karte's diagnosis list reads (DialogDiagnosisList): the master tables of the
-		// general and Anicom diagnosis categories and names, as ValdaVik's W/ClsConst.Values.vb names them.
+		// general and Anicom diagnosis categories and names, as ValdaVik's ClsConst.Values.vb names them.
 		internal static string sql019 {
 			get { return "MST_DIAG_NAME_GENERAL"; }
 		}
