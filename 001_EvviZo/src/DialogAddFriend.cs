@@ -40,7 +40,7 @@ namespace EvviZo
             {
                 return;
             }
-            using (SqlConnection cn = new SqlConnection(Q))
+            using (SqlConnection cn = new SqlConnection(ConnectionString1))
             {
                 SqlCommand cmd = cn.CreateCommand();
                 cn.Open();

@@ -13,7 +13,7 @@ namespace EvviZo
 		private static class Common
 		{
 			internal static int CALL_HISTORY_DISPLAY => global::w.ag.HistoryDays();
-			internal static string CN_CONNECT_STRING => global::w.ac.Q;
+			internal static string CN_CONNECT_STRING => global::w.ac.ConnectionString1;
 			internal static string TBL_CALLHISTORY => global::w.ac.TBL_CALLHISTORY;
 			internal static string TBL_CUSTDATA => global::w.ac.TBL_CUSTDATA;
 			internal static string TBL_PETDATA => global::w.ac.TBL_PETDATA;

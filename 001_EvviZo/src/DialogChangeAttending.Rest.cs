@@ -16,7 +16,7 @@ namespace EvviZo
 			DataTable staff = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_STAFF + (string)global::g.kk.aamy(), global::w.ac.tsd))
+				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_STAFF + (string)global::g.kk.aamy(), global::w.ac.ConnectionString2))
 				{
 					adapter.Fill(staff);
 				}

@@ -51,7 +51,7 @@ namespace EvviZo
         private bool DupicateCheck(int check)
         {
             var is_dupicate_rtn = false;
-            using (var conn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+            using (var conn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
             {
                 var cmd = conn.CreateCommand();
                 cmd.CommandText = string.Format((string)global::g.kk.azxv(), global::w.ac.TBL_PETDATA, check);

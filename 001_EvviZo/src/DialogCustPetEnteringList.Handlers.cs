@@ -74,7 +74,7 @@ namespace EvviZo
                 return;
             }
             int entNoCol = mdt_cust.Columns.IndexOf("Ent_No") + 1;
-            using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+            using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 connection.Open();
                 SqlCommand command = connection.CreateCommand();

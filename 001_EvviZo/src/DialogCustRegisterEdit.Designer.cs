@@ -2430,7 +2430,7 @@ namespace EvviZo
         {
             try
             {
-                SqlDataAdapter adapter = new SqlDataAdapter(((string) global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA), global::w.ac.Q);
+                SqlDataAdapter adapter = new SqlDataAdapter(((string) global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA), global::w.ac.ConnectionString1);
                 DataTable dataTable = new DataTable();
                 adapter.Fill(dataTable);
                 new SqlCommandBuilder(adapter);
@@ -2588,7 +2588,7 @@ namespace EvviZo
             try
             {
                 string[] strArray = new string[] { (string) global::g.kk.alvl(), global::w.ac.TBL_CUSTDATA, (string) global::g.kk.aaqe(), EscapeSql(argbarcode), (string) global::g.kk.ydw() };
-                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(strArray), global::w.ac.Q);
+                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(strArray), global::w.ac.ConnectionString1);
                 DataTable dataTable = new DataTable();
                 adapter.Fill(dataTable);
                 flag = dataTable.Select((string) global::g.kk.azjh() + argbarcode).Length != 0;
@@ -3266,7 +3266,7 @@ namespace EvviZo
                 string petNumber = cust_number + (string) global::g.kk.alxf();
                 string petArg1 = global::w.ac.ui;
                 string petArg2 = (string) global::g.kk.aath();
-                SqlConnection connection = new SqlConnection(global::w.ac.Q);
+                SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     connection.Open();
@@ -3318,7 +3318,7 @@ namespace EvviZo
             bool flag = false;
             try
             {
-                SqlConnection connection = new SqlConnection(global::w.ac.Q);
+                SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     connection.Open();

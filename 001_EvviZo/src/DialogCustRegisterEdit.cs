@@ -2276,7 +2276,7 @@ namespace EvviZo
                 + " WHERE " + global::g.kk.aauf() + " = @mf";
             try
             {
-                using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+                using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     SqlCommand command = new SqlCommand(sql, connection);
                     command.Parameters.AddWithValue("@x", cust.x);
@@ -2588,7 +2588,7 @@ namespace EvviZo
                 + " FROM " + global::w.ac.TBL_CUSTDATA + " WHERE (" + global::g.kk.zqk() + " LIKE @w OR " + global::g.kk.zql() + " LIKE @w OR " + global::g.kk.aaug() + " LIKE @w)"
                 + " AND " + global::g.kk.abdm() + " LIKE @t";
             DataTable table = new DataTable();
-            using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+            using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 SqlCommand command = new SqlCommand(sql, connection);
                 command.Parameters.AddWithValue("@w", "%" + word + "%");

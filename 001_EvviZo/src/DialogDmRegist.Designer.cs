@@ -425,7 +425,7 @@ namespace EvviZo
 
         private void LoadDmTables()
         {
-            using (SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.TBL_DM, (string)global::g.kk.azer()), global::w.ac.Q))
+            using (SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.TBL_DM, (string)global::g.kk.azer()), global::w.ac.ConnectionString1))
             {
                 DataTable table = new DataTable();
                 adapter.Fill(table);

@@ -44,7 +44,7 @@ namespace EvviZo
                 this.tbx_user_title.Focus();
                 return;
             }
-            using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+            using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 con.Open();
                 SqlCommand command = con.CreateCommand();

@@ -1965,7 +1965,7 @@ namespace EvviZo {
         private void load_ryokin_table() {
             this.ohTableVFD.Clear();
             try {
-                SqlDataAdapter RyokinAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_RYOKIN + (string)global::g.kk.yqa(), global::w.ac.tsd);
+                SqlDataAdapter RyokinAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_RYOKIN + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
                 RyokinAdapter.Fill(this.ohTableVFD);
             } catch (Exception ex) {
                 ProjectData.SetProjectError(ex);
@@ -1976,7 +1976,7 @@ namespace EvviZo {
         private void load_ryokin_category_table() {
             this.ohTableVFD_caption.Clear();
             try {
-                SqlDataAdapter CategoryAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_RYOKIN_CATEGORY, global::w.ac.tsd);
+                SqlDataAdapter CategoryAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_RYOKIN_CATEGORY, global::w.ac.ConnectionString2);
                 CategoryAdapter.Fill(this.ohTableVFD_caption);
             } catch (Exception ex) {
                 ProjectData.SetProjectError(ex);
@@ -2092,7 +2092,7 @@ namespace EvviZo {
         private List<string[]> get_consults_list(int ParamTargetID) {
             List<string[]> idList = new List<string[]>();
             string forTargetSelectSQL = (string)global::g.kk.ypv() + global::w.ac.MST_RYOKIN_CATEGORY + (string)global::g.kk.zjx() + Conversions.ToString(ParamTargetID);
-            System.Data.SqlClient.SqlDataAdapter DisplatAdapter = new System.Data.SqlClient.SqlDataAdapter(forTargetSelectSQL, global::w.ac.tsd);
+            System.Data.SqlClient.SqlDataAdapter DisplatAdapter = new System.Data.SqlClient.SqlDataAdapter(forTargetSelectSQL, global::w.ac.ConnectionString2);
             try {
                 System.Data.DataTable DisplatTable = new System.Data.DataTable();
                 DisplatAdapter.Fill(DisplatTable);
@@ -2123,7 +2123,7 @@ namespace EvviZo {
         private bool get_category_flag(int ParamTargetID) {
             bool categoryFlag = false;
             string forTargetSelectSQL = (string)global::g.kk.ypv() + global::w.ac.MST_RYOKIN_CATEGORY + (string)global::g.kk.zjx() + Conversions.ToString(ParamTargetID);
-            SqlDataAdapter CategoryAdapter = new SqlDataAdapter(forTargetSelectSQL, global::w.ac.tsd);
+            SqlDataAdapter CategoryAdapter = new SqlDataAdapter(forTargetSelectSQL, global::w.ac.ConnectionString2);
             try {
                 DataTable CategoryTable = new DataTable();
                 CategoryAdapter.Fill(CategoryTable);
@@ -2162,7 +2162,7 @@ namespace EvviZo {
 
         private void load_spec_option_text() {
             string optionText = "";
-            SqlDataAdapter OptionAdapter = new SqlDataAdapter((string)global::g.kk.zir() + global::w.ac.w9 + (string)global::g.kk.yqa(), global::w.ac.Q);
+            SqlDataAdapter OptionAdapter = new SqlDataAdapter((string)global::g.kk.zir() + global::w.ac.w9 + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1);
             try {
                 DataTable OptionTable = new DataTable();
                 OptionAdapter.Fill(OptionTable);
@@ -2340,7 +2340,7 @@ namespace EvviZo {
                 sql.Append((string)global::g.kk.zhx());
                 sql.Append((string)global::g.kk.zhw() + DateAndTime.Today.ToString((string)global::g.kk.ydn()) + (string)global::g.kk.ydw());
                 sql.Append((string)global::g.kk.zdp());
-                using (SqlDataAdapter SalesAdapter = new SqlDataAdapter(sql.ToString(), global::w.ac.Q)) {
+                using (SqlDataAdapter SalesAdapter = new SqlDataAdapter(sql.ToString(), global::w.ac.ConnectionString1)) {
                     SalesAdapter.Fill(salesTable);
                 }
             } catch (Exception ex) {
@@ -2367,7 +2367,7 @@ namespace EvviZo {
                 sql.Append((string)global::g.kk.zdo() + DateAndTime.Today.ToString((string)global::g.kk.ydn()) + (string)global::g.kk.yoz());
                 sql.Append((string)global::g.kk.zdp());
                 using (DataTable loadTable = new DataTable()) {
-                    using (SqlConnection cn = new SqlConnection(global::w.ac.Q)) {
+                    using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1)) {
                         cn.Open();
                         SqlCommand cmd = cn.CreateCommand();
                         cmd.CommandText = sql.ToString();
@@ -2395,7 +2395,7 @@ namespace EvviZo {
             string vetName = "";
             if (this.ohTableInsurances == null) {
                 this.ohTableInsurances = new DataTable();
-                using (SqlDataAdapter VetAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_VET + (string)global::g.kk.zdd(), global::w.ac.tsd)) {
+                using (SqlDataAdapter VetAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_VET + (string)global::g.kk.zdd(), global::w.ac.ConnectionString2)) {
                     VetAdapter.Fill(this.ohTableInsurances);
                 }
             }
@@ -2741,7 +2741,7 @@ namespace EvviZo {
             }
             string specNum = "";
             try {
-                using (SqlConnection cn = new SqlConnection(global::w.ac.Q)) {
+                using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1)) {
                     cn.Open();
                     SqlCommand cmd = new SqlCommand((string)global::g.kk.zbi() + global::w.ac.TBL_SPEC + (string)global::g.kk.yxq() + Conversions.ToString(ParamSpecId) + (string)global::g.kk.yqa(), cn);
                     object scalarValue = RuntimeHelpers.GetObjectValue(cmd.ExecuteScalar());

@@ -163,7 +163,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();

@@ -707,7 +707,7 @@ namespace EvviZo
 			if (selected_data.Length > 0) {
 				System.Data.DataRow dr = selected_data[0];
 				try {
-					using (SqlConnection cn = new SqlConnection(global::w.ac.Q)) {
+					using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1)) {
 						cn.Open();
 						SqlCommand cmd = cn.CreateCommand();
 						cmd.Transaction = cn.BeginTransaction();
@@ -828,7 +828,7 @@ namespace EvviZo
 		{
 			List<string> items = new List<string>();
 			try {
-				using (SqlDataAdapter da_clinic = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_CLINIC, global::w.ac.tsd)) {
+				using (SqlDataAdapter da_clinic = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_CLINIC, global::w.ac.ConnectionString2)) {
 					System.Data.DataTable dt_clinic = new System.Data.DataTable();
 					da_clinic.Fill(dt_clinic);
 					if (dt_clinic.Rows.Count > 0) {
@@ -837,7 +837,7 @@ namespace EvviZo
 						items.Add(clinic_code + Strings.Space(Math.Max(0, 5 - global::w.EtcFunction.GetByteSizeFromString(clinic_code))) + clinic_name);
 					}
 				}
-				using (SqlDataAdapter da_vet = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_VET + (string)global::g.kk.zdd(), global::w.ac.tsd)) {
+				using (SqlDataAdapter da_vet = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_VET + (string)global::g.kk.zdd(), global::w.ac.ConnectionString2)) {
 					System.Data.DataTable dt_vet = new System.Data.DataTable();
 					da_vet.Fill(dt_vet);
 					foreach (System.Data.DataRow dr in dt_vet.Rows) {
@@ -845,7 +845,7 @@ namespace EvviZo
 						items.Add(vet_code + Strings.Space(Math.Max(0, 5 - global::w.EtcFunction.GetByteSizeFromString(vet_code))) + Conversions.ToString(dr[(string)global::g.kk.aana()]));
 					}
 				}
-				using (SqlDataAdapter da_staff = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_STAFF + (string)global::g.kk.aamy(), global::w.ac.tsd)) {
+				using (SqlDataAdapter da_staff = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_STAFF + (string)global::g.kk.aamy(), global::w.ac.ConnectionString2)) {
 					System.Data.DataTable dt_staff = new System.Data.DataTable();
 					da_staff.Fill(dt_staff);
 					foreach (System.Data.DataRow dr in dt_staff.Rows) {

@@ -709,7 +709,7 @@ namespace EvviZo
 			System.Data.DataTable loaded = this.dt_categories;
 			try
 			{
-				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					cn.Open();
 					SqlCommand cmd = cn.CreateCommand();
@@ -784,7 +784,7 @@ namespace EvviZo
 			System.Data.DataTable dt = new System.Data.DataTable();
 			try
 			{
-				using (SqlDataAdapter da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_MEDICAL_TERM + (string)global::g.kk.ypz() + "@pet_id", global::w.ac.Q))
+				using (SqlDataAdapter da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_MEDICAL_TERM + (string)global::g.kk.ypz() + "@pet_id", global::w.ac.ConnectionString1))
 				{
 					da.SelectCommand.Parameters.AddWithValue("@pet_id", pet_id);
 					da.Fill(dt);
@@ -818,7 +818,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					cn.Open();
 					SqlCommand cmd = cn.CreateCommand();

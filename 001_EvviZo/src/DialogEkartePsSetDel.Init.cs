@@ -134,7 +134,7 @@ namespace EvviZo
 			CheckBox[] boxes = { cbx_ps_set1, cbx_ps_set2, cbx_ps_set3 };
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection sql_con = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection sql_con = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					sql_con.Open();
 					System.Data.SqlClient.SqlCommand sql_cmd = sql_con.CreateCommand();

@@ -1799,7 +1799,7 @@ namespace EvviZo {
         
         private void LoadPhraseTables() {
             try {
-                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.tsd);
+                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString2);
                 try {
                     connection.Open();
                     System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -1934,7 +1934,7 @@ namespace EvviZo {
             this._medicineTable.CaseSensitive = true;
             try {
                 System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(((string)global::g.kk.ypv() + global::w.ac.wK 
-                                + (string)global::g.kk.yss()), global::w.ac.tsd);
+                                + (string)global::g.kk.yss()), global::w.ac.ConnectionString2);
                 try {
                     adapter.Fill(this._medicineTable);
                 }
@@ -2003,7 +2003,7 @@ namespace EvviZo {
                 query = (query + (string)global::g.kk.you() + global::w.ac.i + (string)global::g.kk.ypx());
                 query = (query + (string)global::g.kk.ypy());
                 query = (query + (string)global::g.kk.ypz() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this._patientId) + (string)global::g.kk.yqa());
-                System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.ConnectionString1);
                 try {
                     adapter.Fill(this._lastSoapTable);
                 }

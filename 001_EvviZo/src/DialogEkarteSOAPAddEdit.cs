@@ -61,7 +61,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					SqlCommand command = connection.CreateCommand();

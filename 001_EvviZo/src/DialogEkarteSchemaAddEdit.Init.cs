@@ -1334,7 +1334,7 @@ namespace EvviZo
 			DataTable p_table = new DataTable();
 			try
 			{
-				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where del_flg = 0", global::w.ac.tsd))
+				using (SqlDataAdapter p_adapter = new SqlDataAdapter("select * from " + global::w.ac.wH + " where del_flg = 0", global::w.ac.ConnectionString2))
 				{
 					p_adapter.Fill(p_table);
 				}

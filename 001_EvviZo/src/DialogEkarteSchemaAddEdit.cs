@@ -217,7 +217,7 @@ namespace EvviZo
 				try
 				{
 					int p_schema_mst_id = Conversions.ToInteger(b.Tag);
-					using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.tsd))
+					using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString2))
 					{
 						p_sqlcon.Open();
 						SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
@@ -329,7 +329,7 @@ namespace EvviZo
 				byte[] p_bytes = (byte[])new ImageConverter().ConvertTo(p_image, typeof(byte[]));
 
 				int p_next_no = 1;
-				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.tsd))
+				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString2))
 				{
 					SqlCommand p_sqlcmd = new SqlCommand((string)global::g.kk.aykz() + global::w.ac.wH + (string)global::g.kk.ayla(), p_sqlcon);
 					p_sqlcon.Open();
@@ -344,7 +344,7 @@ namespace EvviZo
 					}
 				}
 
-				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.tsd))
+				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString2))
 				{
 					SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
 					p_sqlcon.Open();
@@ -382,7 +382,7 @@ namespace EvviZo
 			int p_count = 0;
 			try
 			{
-				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.tsd))
+				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString2))
 				{
 					p_sqlcon.Open();
 					SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
@@ -629,7 +629,7 @@ namespace EvviZo
 			{
 				int p_schema_mst_id = CurrentPanel.schema_msg_id;
 				byte[] p_image_bytes = Get_Schema_ImageBytes();
-				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
 					p_sqlcon.Open();
@@ -711,7 +711,7 @@ namespace EvviZo
 				}
 
 				byte[] p_image_bytes = Get_Schema_ImageBytes();
-				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
 					p_sqlcon.Open();
@@ -802,7 +802,7 @@ namespace EvviZo
 			try
 			{
 				DataTable p_table = new DataTable();
-				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					p_sqlcon.Open();
 					SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();
@@ -842,7 +842,7 @@ namespace EvviZo
 						//  changed by someone else: take over the stored state and redisplay
 						MessageBox.Show((string)global::g.kk.ayjk(), (string)global::g.kk.anhu(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 						__CurrentShema[p_column] = p_table.Rows[0][(string)global::g.kk.anjm()];
-						using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.Q))
+						using (SqlConnection p_sqlcon = new SqlConnection(global::w.ac.ConnectionString1))
 						{
 							p_sqlcon.Open();
 							SqlCommand p_sqlcmd = p_sqlcon.CreateCommand();

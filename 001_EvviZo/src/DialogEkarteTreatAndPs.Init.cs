@@ -1262,7 +1262,7 @@ namespace EvviZo
 			m_dtLastPs = new DataTable();
 			try
 			{
-				using (SqlConnection sql_con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection sql_con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					sql_con.Open();
 					SqlCommand sql_cmd = sql_con.CreateCommand();

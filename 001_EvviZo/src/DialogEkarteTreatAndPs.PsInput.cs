@@ -222,7 +222,7 @@ namespace EvviZo
 			m_dtPsItems = new DataTable();
 			try
 			{
-				using (SqlDataAdapter da = new SqlDataAdapter("SELECT * FROM " + global::w.ac.o + " WHERE " + (string)global::g.kk.ahax() + " = @history_id", global::w.ac.Q))
+				using (SqlDataAdapter da = new SqlDataAdapter("SELECT * FROM " + global::w.ac.o + " WHERE " + (string)global::g.kk.ahax() + " = @history_id", global::w.ac.ConnectionString1))
 				{
 					da.SelectCommand.Parameters.AddWithValue("@history_id", m_consult_id);
 					da.Fill(m_dtPsItems);
@@ -239,7 +239,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection sql_con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection sql_con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					sql_con.Open();
 					SqlCommand sql_cmd = sql_con.CreateCommand();

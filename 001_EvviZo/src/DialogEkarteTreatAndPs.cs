@@ -137,7 +137,7 @@ namespace EvviZo
         {
             try
             {
-                using (var sql_con = new SqlConnection(global::w.ac.Q))
+                using (var sql_con = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     sql_con.Open();
                     var sql_cmd = sql_con.CreateCommand();
@@ -243,7 +243,7 @@ namespace EvviZo
             try
             {
                 string now_str = DateAndTime.Now.ToString((string)global::g.kk.zfl());
-                using (var sql_con = new SqlConnection(global::w.ac.Q))
+                using (var sql_con = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     sql_con.Open();
                     var sql_cmd = sql_con.CreateCommand();
@@ -306,7 +306,7 @@ namespace EvviZo
             m_dtMedicine.CaseSensitive = true;
             try
             {
-                using (var da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.wK + (string)global::g.kk.yss(), global::w.ac.tsd))
+                using (var da = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.wK + (string)global::g.kk.yss(), global::w.ac.ConnectionString2))
                 {
                     da.Fill(m_dtMedicine);
                 }
@@ -498,7 +498,7 @@ namespace EvviZo
                 sql += (string)global::g.kk.you() + global::w.ac.i + (string)global::g.kk.ypx();
                 sql += (string)global::g.kk.ypy();
                 sql += (string)global::g.kk.ypz() + Conversions.ToString(m_ConsultBasicForm.w) + (string)global::g.kk.yqa();
-                using (var da = new SqlDataAdapter(sql, global::w.ac.Q))
+                using (var da = new SqlDataAdapter(sql, global::w.ac.ConnectionString1))
                 {
                     da.Fill(m_dtPsSet);
                 }
@@ -541,7 +541,7 @@ namespace EvviZo
 
             try
             {
-                using (var sql_con = new SqlConnection(global::w.ac.Q))
+                using (var sql_con = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     sql_con.Open();
                     var sql_cmd = sql_con.CreateCommand();
@@ -857,7 +857,7 @@ namespace EvviZo
         /// </summary>
         private void LoadSpecData()
         {
-            using (var sql_con = new SqlConnection(global::w.ac.Q))
+            using (var sql_con = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 sql_con.Open();
                 var sql_cmd = sql_con.CreateCommand();
@@ -1006,7 +1006,7 @@ namespace EvviZo
             try
             {
                 string name = "";
-                using (var sql_con = new SqlConnection(global::w.ac.tsd))
+                using (var sql_con = new SqlConnection(global::w.ac.ConnectionString2))
                 {
                     sql_con.Open();
                     var sql_cmd = sql_con.CreateCommand();

@@ -1005,7 +1005,7 @@ namespace EvviZo
 		private bool checkCustNoDiffer(string pStrCustNo)
 		{
 			bool flag = false;
-			SqlConnection sqlConnection = new SqlConnection(ac.Q);
+			SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
 			try
 			{
 				try
@@ -1376,7 +1376,7 @@ namespace EvviZo
 			stringBuilder.Append((string)kk.alce() + EscapeSql(text8) + (string)kk.ydw());
 			stringBuilder.Append((string)kk.agnw() + Conversions.ToString(num2));
 			stringBuilder.Append((string)kk.yqa());
-			SqlConnection sqlConnection = new SqlConnection(ac.Q);
+			SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
 			try
 			{
 				try

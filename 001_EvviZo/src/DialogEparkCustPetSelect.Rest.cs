@@ -198,7 +198,7 @@ namespace EvviZo
 			{
 				age = Conversions.ToInteger(this.GetAgeAndMonth(birthday)[0]);
 			}
-			using (SqlConnection con = new SqlConnection(ac.Q))
+			using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
 			{
 				con.Open();
 				SqlCommand command = con.CreateCommand();

@@ -680,7 +680,7 @@ namespace EvviZo
 			DataTable months = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + w.ac.MST_PVNT_PRT_FILA_MONTH, w.ac.tsd))
+				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + w.ac.MST_PVNT_PRT_FILA_MONTH, w.ac.ConnectionString2))
 				{
 					adapter.Fill(months);
 				}

@@ -43,7 +43,7 @@ namespace EvviZo
 			{
 				string selectCommandText = "SELECT * FROM " + w.ac.MST_FILARIA + " WHERE (DATE_NEXT<=DATEADD(year,-10,GETDATE()))";
 				DataTable dataTable = new DataTable();
-				using (SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(selectCommandText, w.ac.tsd))
+				using (SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(selectCommandText, w.ac.ConnectionString2))
 				{
 					sqlDataAdapter.Fill(dataTable);
 				}
@@ -56,7 +56,7 @@ namespace EvviZo
 						// is converted to an integer and back to keep the text numeric.
 						stringBuilder.Append("DELETE FROM " + w.ac.MST_FILARIA + " WHERE FILARIA_ID=" + Conversions.ToString(Conversions.ToInteger(dataRow["FILARIA_ID"])) + ";");
 					}
-					using (SqlConnection sqlConnection = new SqlConnection(w.ac.tsd))
+					using (SqlConnection sqlConnection = new SqlConnection(w.ac.ConnectionString2))
 					{
 						sqlConnection.Open();
 						SqlCommand sqlCommand = sqlConnection.CreateCommand();

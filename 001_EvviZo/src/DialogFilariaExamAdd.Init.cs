@@ -422,7 +422,7 @@ namespace EvviZo
 			DataTable exams = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 2 e.* FROM " + w.ac.TBL_FILA_EXAM + " e INNER JOIN " + w.ac.TBL_CONSULT_HISTORY + " h ON h.history_id = e.history_id WHERE h.gairai_id = @pet_id AND e.fila_exam_date < @exam_date ORDER BY e.fila_exam_date DESC", w.ac.Q))
+				using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 2 e.* FROM " + w.ac.TBL_FILA_EXAM + " e INNER JOIN " + w.ac.TBL_CONSULT_HISTORY + " h ON h.history_id = e.history_id WHERE h.gairai_id = @pet_id AND e.fila_exam_date < @exam_date ORDER BY e.fila_exam_date DESC", w.ac.ConnectionString1))
 				{
 					adapter.SelectCommand.Parameters.AddWithValue("@pet_id", pet_id);
 					adapter.SelectCommand.Parameters.AddWithValue("@exam_date", Conversions.ToDate(lbl_fk_date.Text).ToString("yyyy/MM/dd"));

@@ -81,7 +81,7 @@ namespace EvviZo {
 				this.owner_table.Dispose();
 				this.owner_table = new DataTable();
 
-				SqlConnection cn = new SqlConnection(ac.Q);
+				SqlConnection cn = new SqlConnection(ac.ConnectionString1);
 				try {
 					cn.Open();
 					SqlCommand cmd = cn.CreateCommand();

@@ -1353,7 +1353,7 @@ namespace EvviZo
             string temp_apno = global::w.EtcFunction.F(web_result, web_result_key);
             if (Operators.CompareString(temp_apno, "", false) != 0)
             {
-                var con2 = new SqlConnection(global::w.ac.Q);
+                var con2 = new SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     var com2 = con2.CreateCommand();
@@ -1424,7 +1424,7 @@ namespace EvviZo
             string temp_apno = global::w.EtcFunction.F(web_result, web_result_key);
             if (Operators.CompareString(temp_apno, "", false) != 0)
             {
-                var con2 = new SqlConnection(global::w.ac.Q);
+                var con2 = new SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     var com2 = con2.CreateCommand();

@@ -972,7 +972,7 @@ namespace EvviZo {
                 d = d + (string)global::g.kk.aowa();
                 d = d + (string)global::g.kk.you() + global::w.ac.MST_BLOOD_EXAM_NAME + (string)global::g.kk.aowb();
                 d = d + (string)global::g.kk.awpg();
-                System.Data.SqlClient.SqlDataAdapter f = new System.Data.SqlClient.SqlDataAdapter(d, global::w.ac.tsd);
+                System.Data.SqlClient.SqlDataAdapter f = new System.Data.SqlClient.SqlDataAdapter(d, global::w.ac.ConnectionString2);
                 f.Fill(this.dt_exam_format);
             } catch (System.Exception m) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(m);
@@ -985,7 +985,7 @@ namespace EvviZo {
         private void LoadKensaData(int d) {
             try {
                 string f = (string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + (string)global::g.kk.acfw() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(d);
-                System.Data.SqlClient.SqlDataAdapter k = new System.Data.SqlClient.SqlDataAdapter(f, global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter k = new System.Data.SqlClient.SqlDataAdapter(f, global::w.ac.ConnectionString1);
                 System.Data.DataTable m = new System.Data.DataTable();
                 k.Fill(m);
                 System.Data.DataRow n = m.Rows[0];
@@ -1005,7 +1005,7 @@ namespace EvviZo {
                 this.kensadata.kensa_typical_category = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(n[(string)global::g.kk.aotl()]);
                 this.kensadata.a = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(n[(string)global::g.kk.actg()]);
                 f = (string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM_DATA + (string)global::g.kk.acfw() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(d);
-                System.Data.SqlClient.SqlDataAdapter s = new System.Data.SqlClient.SqlDataAdapter(f, global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter s = new System.Data.SqlClient.SqlDataAdapter(f, global::w.ac.ConnectionString1);
                 s.Fill(this.dt_kensa_data);
             } catch (System.Exception r) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(r);
@@ -1027,7 +1027,7 @@ namespace EvviZo {
 
         private void LoadUserIndexRows() {
             this.user_index_rows.Clear();
-            System.Data.SqlClient.SqlDataAdapter d = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_BLOOD_EXAM_USER + (string)global::g.kk.awot(), global::w.ac.tsd);
+            System.Data.SqlClient.SqlDataAdapter d = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.MST_BLOOD_EXAM_USER + (string)global::g.kk.awot(), global::w.ac.ConnectionString2);
             try {
                 System.Data.DataTable f = new System.Data.DataTable();
                 d.Fill(f);
@@ -1047,7 +1047,7 @@ namespace EvviZo {
         private void LoadUserSetting() {
             try {
                 this.dt_user_setting = new System.Data.DataTable();
-                System.Data.SqlClient.SqlConnection d = new System.Data.SqlClient.SqlConnection(global::w.ac.tsd);
+                System.Data.SqlClient.SqlConnection d = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString2);
                 try {
                     d.Open();
                     System.Data.SqlClient.SqlCommand f = new System.Data.SqlClient.SqlCommand((string)global::g.kk.ypv() + global::w.ac.wE + (string)global::g.kk.yqa(), d);

@@ -1235,7 +1235,7 @@ namespace EvviZo
 		{
 			try
 			{
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.tsd);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString2);
 				try
 				{
 					sqlConnection.Open();

@@ -826,7 +826,7 @@ namespace EvviZo
 			DataTable names = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.tsd))
+				using (SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.ConnectionString2))
 				{
 					adapter.Fill(names);
 				}

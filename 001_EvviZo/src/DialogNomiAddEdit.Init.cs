@@ -599,7 +599,7 @@ namespace EvviZo
 			DataTable medicines = new DataTable();
 			try
 			{
-				using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + w.ac.MST_NOMI + " ORDER BY sort_no", w.ac.tsd))
+				using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + w.ac.MST_NOMI + " ORDER BY sort_no", w.ac.ConnectionString2))
 				{
 					adapter.Fill(medicines);
 				}

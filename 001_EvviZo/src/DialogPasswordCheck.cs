@@ -55,7 +55,7 @@ namespace EvviZo
             bool b_ok = false;
             // Reads the stored password row with a query assembled from three string pieces; only
             // the first row of the result is consulted.
-            using (SqlDataAdapter adp = new((string)(my.kk.ypv() + w.ac.wb + my.kk.yqa()), w.ac.tsd))
+            using (SqlDataAdapter adp = new((string)(my.kk.ypv() + w.ac.wb + my.kk.yqa()), w.ac.ConnectionString2))
             {
                 DataTable dt = new();
                 adp.Fill(dt);

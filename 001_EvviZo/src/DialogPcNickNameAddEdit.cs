@@ -11,7 +11,7 @@ namespace EvviZo
 		// The nicknames already given, for the duplicate check.
 		private void DialogPcNickNameAddEdit_Load(object sender, EventArgs e)
 		{
-			using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_PCNICKNAME, global::w.ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_PCNICKNAME, global::w.ac.ConnectionString1))
 			{
 				adapter.Fill(_table);
 			}
@@ -56,7 +56,7 @@ namespace EvviZo
 				lbl_warn.Visible = true;
 				return;
 			}
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
 				SqlCommand command = connection.CreateCommand();

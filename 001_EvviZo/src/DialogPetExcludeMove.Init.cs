@@ -969,7 +969,7 @@ namespace EvviZo
             int count = 0;
             try
             {
-                using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+                using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     SqlCommand command = new SqlCommand("SELECT COUNT(*) FROM " + global::w.ac.TBL_SPEC + " WHERE " + global::g.kk.ypz() + " = @pet", connection);
                     command.Parameters.AddWithValue("@pet", this.source.w);
@@ -1064,7 +1064,7 @@ namespace EvviZo
             if (custNo.Length > 0 && karteNo.Contains("-") && custNo != this.sourcecustomercode)
             {
                 DataTable table = new DataTable();
-                using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+                using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     SqlCommand command = new SqlCommand("SELECT " + global::g.kk.abrv() + ", " + global::g.kk.zqk() + ", " + global::g.kk.zql() + ", " + global::g.kk.aauj() + " FROM " + global::w.ac.TBL_CUSTDATA + " WHERE " + global::g.kk.aauf() + " = @no", connection);
                     command.Parameters.AddWithValue("@no", custNo);

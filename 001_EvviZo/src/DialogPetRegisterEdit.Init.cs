@@ -2106,7 +2106,7 @@ namespace EvviZo
 			}
 			try
 			{
-				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					SqlCommand command = new SqlCommand(sql, connection);
 					command.Parameters.AddWithValue("@name", this.tbx_petname.Text.Trim());

@@ -147,7 +147,7 @@ namespace EvviZo
 			{
 				// The whole customer table is loaded so that SqlCommandBuilder can generate the
 				// DELETE from the adapter's select command.
-				SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA, global::w.ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA, global::w.ac.ConnectionString1);
 				DataTable table = new DataTable();
 				adapter.Fill(table);
 				SqlCommandBuilder builder = new SqlCommandBuilder(adapter);
@@ -438,7 +438,7 @@ namespace EvviZo
 			int result = 1;
 			try
 			{
-				SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ambm() + global::w.ac.TBL_FACEIMAGE, global::w.ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ambm() + global::w.ac.TBL_FACEIMAGE, global::w.ac.ConnectionString1);
 				DataTable table = new DataTable();
 				adapter.Fill(table);
 				// The next number is the current row count plus one, so it can repeat an existing
@@ -459,7 +459,7 @@ namespace EvviZo
 				// The breed id is quoted by doubling single quotes before being put into the SQL
 				// text; a null id becomes an empty string.
 				string query = (string)global::g.kk.ambm() + global::w.ac.TBL_FACEIMAGE + (string)global::g.kk.aate() + (breed.m_id ?? "").Replace("'", "''") + (string)global::g.kk.avmn();
-				SqlDataAdapter adapter = new SqlDataAdapter(query, global::w.ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter(query, global::w.ac.ConnectionString1);
 				DataTable table = new DataTable();
 				adapter.Fill(table);
 				if (table.Rows.Count != 0)

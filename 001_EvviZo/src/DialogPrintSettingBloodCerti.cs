@@ -586,7 +586,7 @@ namespace EvviZo
 						string[] array = new string[5] { getstring(102061), ac.MST_BLOOD_EXAM_USER, getstring(102062), null, null };
 						array[3] = text2;
 						array[4] = getstring(99409);
-						SqlDataAdapter selectCommand = new SqlDataAdapter(string.Concat(array), ac.tsd);
+						SqlDataAdapter selectCommand = new SqlDataAdapter(string.Concat(array), ac.ConnectionString2);
 						DataTable dataTable = new DataTable();
 						selectCommand.Fill(dataTable);
 						result = Conversions.ToString(dataTable.Rows[0][0]);

@@ -220,7 +220,7 @@ namespace EvviZo
                 sql.Append("");
                 sql.Append("");
                 // The using block closes the connection even if the query throws.
-                using (SqlConnection cn = new SqlConnection(ac.Q))
+                using (SqlConnection cn = new SqlConnection(ac.ConnectionString1))
                 {
                     cn.Open();
                     SqlCommand cmd = cn.CreateCommand();

@@ -427,7 +427,7 @@ namespace EvviZo
 				visitorTable.Clear();
 				hospTable.Clear();
 
-				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					cn.Open();
 					SqlCommand cmCommand = cn.CreateCommand();
@@ -647,7 +647,7 @@ namespace EvviZo
 			bool ans = false;
 			try
 			{
-				using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					cn.Open();
 					

@@ -514,7 +514,7 @@ public partial class DialogSalesDetail : Form
       if (MessageBox.Show((string)GlobalState.kk.aupk(), (string)GlobalState.kk.aupl(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk) == DialogResult.Yes)
       {
          int num = Conversions.ToInteger(row_sales[(string)GlobalState.kk.zhz()]);
-         using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
+         using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1))
          {
             SqlCommand sqlCommand = sqlConnection.CreateCommand();
             sqlConnection.Open();

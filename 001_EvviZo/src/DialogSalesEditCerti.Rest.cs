@@ -19,7 +19,7 @@ namespace EvviZo
 		{
 			internal static readonly string PATH_MANUAL_DIR = global::w.ac.PATH_MANUAL_DIR;
 			internal static readonly string TBL_SALES = global::w.ac.TBL_SALES;
-			internal static readonly string CN = global::w.ac.Q;
+			internal static readonly string CN = global::w.ac.ConnectionString1;
 		}
 
 		// 売上行の列名

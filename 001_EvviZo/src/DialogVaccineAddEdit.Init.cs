@@ -1298,7 +1298,7 @@ namespace EvviZo
 			DataTable vaccines = new DataTable();
 			try
 			{
-				using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.MST_VACCINE + " WHERE use_flg = 1" + (cbbx_vactype.SelectedIndex >= 0 ? " AND vactype = @vactype" : "") + " ORDER BY sort_no", global::w.ac.tsd))
+				using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.MST_VACCINE + " WHERE use_flg = 1" + (cbbx_vactype.SelectedIndex >= 0 ? " AND vactype = @vactype" : "") + " ORDER BY sort_no", global::w.ac.ConnectionString2))
 				{
 					adapter.SelectCommand.Parameters.AddWithValue("@vactype", cbbx_vactype.SelectedIndex + 1);
 					adapter.Fill(vaccines);
@@ -1384,7 +1384,7 @@ namespace EvviZo
 				DataTable table = new DataTable();
 				try
 				{
-					using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.we + (string)global::g.kk.yqa(), global::w.ac.tsd))
+					using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.we + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2))
 					{
 						adapter.Fill(table);
 					}

@@ -45,7 +45,7 @@ namespace EvviZo
 			sb.Append("and visit.pet_no is null ");
 			sb.Append("order by pet.pet_no");
 
-			using (var sda = new global::System.Data.SqlClient.SqlDataAdapter(sb.ToString(), global::w.ac.Q))
+			using (var sda = new global::System.Data.SqlClient.SqlDataAdapter(sb.ToString(), global::w.ac.ConnectionString1))
 			{
 				// A null owner number is sent as DBNull, and "cust_no = NULL" matches nothing, so
 				// the list comes back empty.
@@ -72,7 +72,7 @@ namespace EvviZo
 				sb.Append(GetCrewSqlString(pet_no, prms));
 			}
 
-			var cnn = new global::System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+			var cnn = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 			try
 			{
 				cnn.Open();

@@ -63,7 +63,7 @@ namespace EvviZo
                 {
                     // The placeholder is replaced by the first cell of the first row the pet table
                     // query returns; an empty table makes Rows[0] throw before any state changes.
-                    SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(string.Concat((string)global::g.kk.asha(), Class_Mmi.TBL_PETDATA), Class_Mmi.Q);
+                    SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(string.Concat((string)global::g.kk.asha(), Class_Mmi.TBL_PETDATA), Class_Mmi.ConnectionString1);
                     try
                     {
                         DataTable dataTable = new DataTable();

@@ -25,7 +25,7 @@ using System.Drawing.Imaging;
 			List<string[]> ret = new List<string[]>();
 			string sql = "select * from " + w.ac.MST_RYOKIN_CATEGORY + " where 外来区分=" + Conversions.ToString(mode);
 
-			using (SqlDataAdapter da = new SqlDataAdapter(sql, w.ac.tsd))
+			using (SqlDataAdapter da = new SqlDataAdapter(sql, w.ac.ConnectionString2))
 			{
 				DataTable dt = new DataTable();
 				da.Fill(dt);
@@ -51,7 +51,7 @@ using System.Drawing.Imaging;
 		{
 			bool shwyWebUrl = false;
 			string sql = "select * from " + w.ac.MST_RYOKIN_CATEGORY + " where 外来区分=" + Conversions.ToString(mode);
-			using (SqlDataAdapter da = new SqlDataAdapter(sql, w.ac.tsd))
+			using (SqlDataAdapter da = new SqlDataAdapter(sql, w.ac.ConnectionString2))
 			{
 				DataTable dt = new DataTable();
 				da.Fill(dt);
@@ -227,7 +227,7 @@ using System.Drawing.Imaging;
 		private void wgetpublish()
 		{
 			var wval = "";
-			using (SqlDataAdapter da = new SqlDataAdapter("select * from m1 where 企業コード=@code", w.ac.Q))
+			using (SqlDataAdapter da = new SqlDataAdapter("select * from m1 where 企業コード=@code", w.ac.ConnectionString1))
 			{
 				da.SelectCommand.Parameters.AddWithValue("@code", w.ac.w9);
 				DataTable dt = new DataTable();

@@ -1299,8 +1299,8 @@ namespace EvviZo
             try
             {
                 // The query text is the prefix from g.kk.ypv() followed by the table name, run on
-                // the connection in w.ac.tsd.
-                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN), global::w.ac.tsd);
+                // the connection in w.ac.ConnectionString2.
+                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN), global::w.ac.ConnectionString2);
                 adapter.Fill(ksl);
             }
             catch (Exception)
@@ -1320,7 +1320,7 @@ namespace EvviZo
             ksm.Clear();
             try
             {
-                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN_CATEGORY), global::w.ac.tsd);
+                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN_CATEGORY), global::w.ac.ConnectionString2);
                 adapter.Fill(ksm);
             }
             catch (Exception)

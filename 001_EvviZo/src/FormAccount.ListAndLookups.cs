@@ -186,7 +186,7 @@ namespace EvviZo
 				};
 				string selectCommandText = string.Concat(array);
 				System.Data.DataTable dataTable = new System.Data.DataTable();
-				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter = new System.Data.SqlClient.SqlDataAdapter(selectCommandText, global::w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter = new System.Data.SqlClient.SqlDataAdapter(selectCommandText, global::w.ac.ConnectionString1);
 				try
 				{
 					sqlDataAdapter.Fill(dataTable);
@@ -247,7 +247,7 @@ namespace EvviZo
 					item2.sheet_no = 1;
 					item2.ds_spec_ins = CreateSpecIns(item2.sheet_no);
 					kuf = item2.ds_spec_ins;
-					System.Data.SqlClient.SqlConnection sqlConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+					System.Data.SqlClient.SqlConnection sqlConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
 						sqlConnection.Open();
@@ -302,7 +302,7 @@ namespace EvviZo
 					stringBuilder.Append((string)global::g.kk.ycw());
 				}
 				stringBuilder.Append((string)global::g.kk.yqa());
-				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter2 = new System.Data.SqlClient.SqlDataAdapter(stringBuilder.ToString(), global::w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter2 = new System.Data.SqlClient.SqlDataAdapter(stringBuilder.ToString(), global::w.ac.ConnectionString1);
 				System.Data.DataTable dataTable2;
 				try
 				{

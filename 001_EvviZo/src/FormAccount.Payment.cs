@@ -390,7 +390,7 @@ namespace EvviZo
 
         private void InsertReserve(string firstValue, string seventhValue, string secondValue)
         {
-            using (SqlConnection MyConnection = new SqlConnection(w.ac.Q))
+            using (SqlConnection MyConnection = new SqlConnection(w.ac.ConnectionString1))
             {
                 MyConnection.Open();
                 SqlCommand MyCommand = MyConnection.CreateCommand();
@@ -443,7 +443,7 @@ namespace EvviZo
             MySql = MySql + (string)g.kk.aguz() + secondValue + (string)g.kk.ydw();
             MySql = MySql + (string)g.kk.aarb() + DateAndTime.Now.ToString((string)g.kk.zfl()) + (string)g.kk.ydw();
             MySql = MySql + (string)g.kk.ypz() + Conversions.ToString(kub.w);
-            using (SqlConnection MyConnection = new SqlConnection(w.ac.Q))
+            using (SqlConnection MyConnection = new SqlConnection(w.ac.ConnectionString1))
             {
                 SqlCommand MyCommand = MyConnection.CreateCommand();
                 MyCommand.CommandText = MySql;

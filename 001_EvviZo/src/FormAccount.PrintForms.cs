@@ -127,7 +127,7 @@ namespace EvviZo
                 var _dt = new System.Data.DataTable();
                 try
                 {
-                    var con_ = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                    var con_ = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                     try
                     {
                         con_.Open();
@@ -446,7 +446,7 @@ namespace EvviZo
             // <20100930166343609 ここまで>
             this.a(dlg_, report_);
             // The print sequence is updated only after the report has been printed.
-            var sqlcon_ = new System.Data.SqlClient.SqlConnection(global::w.ac.tsd);
+            var sqlcon_ = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString2);
             try
             {
                 sqlcon_.Open();
@@ -485,7 +485,7 @@ namespace EvviZo
         {
             var adp = new System.Data.SqlClient.SqlDataAdapter(
                 g.kk.ypv() + global::w.ac.TBL_SPEC + g.kk.yxq() + Conversions.ToString(custid),
-                global::w.ac.Q);
+                global::w.ac.ConnectionString1);
             try
             {
                 var dt = new System.Data.DataTable();
@@ -524,7 +524,7 @@ namespace EvviZo
             var sequencial_no_ = -1;
 
             var adapter_ = new System.Data.SqlClient.SqlDataAdapter(
-                g.kk.ypv() + global::w.ac.TBL_CUSTDATA + g.kk.aahi() + global::w.ac.TBL_PETDATA + g.kk.agqx() + g.kk.ypz() + Conversions.ToString(custid), global::w.ac.Q)
+                g.kk.ypv() + global::w.ac.TBL_CUSTDATA + g.kk.aahi() + global::w.ac.TBL_PETDATA + g.kk.agqx() + g.kk.ypz() + Conversions.ToString(custid), global::w.ac.ConnectionString1)
                 ;
 
             var t_d_custdata_ = new System.Data.DataTable();
@@ -571,7 +571,7 @@ namespace EvviZo
                 _strSQL.Append(g.kk.ytg());
                 _strSQL.Append(g.kk.yyi());
 
-                var con_ = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                var con_ = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     con_.Open();

@@ -100,7 +100,7 @@ namespace EvviZo
 		}
 		private void UpdateCustomerAmount(int customerId, decimal amount)
 		{
-			System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+			System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 			try
 			{
 				System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -221,7 +221,7 @@ namespace EvviZo
 		}
 		private void ExecuteSpecStatement(string key)
 		{
-			System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+			System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 			try
 			{
 				connection.Open();
@@ -340,7 +340,7 @@ namespace EvviZo
 		private void RenumberSpecRows(int accountId)
 		{
 			System.Data.DataTable specTable = new System.Data.DataTable();
-			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_SPEC + global::g.kk.ypz() + Conversions.ToString(accountId) + global::g.kk.altf(), global::w.ac.Q);
+			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_SPEC + global::g.kk.ypz() + Conversions.ToString(accountId) + global::g.kk.altf(), global::w.ac.ConnectionString1);
 			adapter.Fill(specTable);
 			if(specTable.Rows.Count > 0)
 			{
@@ -356,7 +356,7 @@ namespace EvviZo
 					str.Append(global::g.kk.yyj() + global::w.ac.TBL_SPEC + global::g.kk.arsr() + Conversions.ToString(index + 1) + global::g.kk.yxq() + Conversions.ToString(specId) + global::g.kk.yqa());
 					index += 1;
 				}
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					connection.Open();
@@ -395,7 +395,7 @@ namespace EvviZo
 				var specTable = new System.Data.DataTable();
 				try
 				{
-					var adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.afpz() + global::w.ac.TBL_SPEC + global::g.kk.yxq() + Conversions.ToString(accountId) + global::g.kk.yqa(), global::w.ac.Q);
+					var adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.afpz() + global::w.ac.TBL_SPEC + global::g.kk.yxq() + Conversions.ToString(accountId) + global::g.kk.yqa(), global::w.ac.ConnectionString1);
 					adapter.Fill(specTable);
 				}
 				catch(Exception ex)
@@ -421,7 +421,7 @@ namespace EvviZo
 		{
 			try
 			{
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					connection.Open();

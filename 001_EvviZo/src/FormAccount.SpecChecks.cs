@@ -21,7 +21,7 @@ namespace EvviZo
 			{
 				string message;
 				//client?????????????
-				using (SqlConnection con = new SqlConnection(ac.Q))
+				using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
 				{
 					con.Open();
 					SqlCommand com = con.CreateCommand();
@@ -36,7 +36,7 @@ namespace EvviZo
 				//?????????
 				if ((f.itw))
 				{
-					using (SqlConnection con = new SqlConnection(ac.Q))
+					using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
 					{
 						con.Open();
 						SqlCommand com = con.CreateCommand();
@@ -120,7 +120,7 @@ namespace EvviZo
 			{
 				DataTable tableSub = new DataTable();
 				string sql = ks.arvn() + ac.TBL_SPEC + ks.aaqe() + (kuc.mf ?? "").Replace("'", "''") + ks.aapp();
-				using (SqlDataAdapter adapter = new SqlDataAdapter(sql, ac.Q))
+				using (SqlDataAdapter adapter = new SqlDataAdapter(sql, ac.ConnectionString1))
 				{
 					adapter.Fill(tableSub);
 				}
@@ -170,7 +170,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection con = new SqlConnection(ac.Q))
+				using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
 				{
 					con.Open();
 					string sql = ks.yyj() + ac.TBL_SPEC + ks.yyk() + Conversions.ToString(specNumber) + ks.yqa();
@@ -425,7 +425,7 @@ namespace EvviZo
 					kwm = null;
 				}
 				kwm = new DataTable();
-				using (SqlConnection con = new SqlConnection(ac.Q))
+				using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
 				{
 					con.Open();
 					SqlCommand com = con.CreateCommand();

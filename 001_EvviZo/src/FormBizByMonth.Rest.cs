@@ -152,7 +152,7 @@ namespace EvviZo
                 + " WHERE S.SLIP_DATE >= @beginday AND S.SLIP_DATE < @endday" + (cbbx_category.Text != "" ? " AND D.RYOKIN_CATEGORY = @category" : "")
                 + " ORDER BY D.RYOKIN_NO";
             DataTable sales = new DataTable();
-            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1))
             {
                 adapter.SelectCommand.Parameters.AddWithValue("@beginday", begin.ToString("yyyy/MM/dd"));
                 adapter.SelectCommand.Parameters.AddWithValue("@endday", begin.AddMonths(months).ToString("yyyy/MM/dd"));

@@ -197,7 +197,7 @@ namespace EvviZo
                 + " FROM " + global::w.ac.TBL_SALES_DETAIL + " D JOIN " + global::w.ac.TBL_SALES + " S ON (S.SALES_ID = D.SALES_ID)"
                 + " JOIN " + global::w.ac.TBL_PETDATA + " P ON (S.PET_ID = P.PETID) JOIN " + global::w.ac.TBL_CUSTDATA + " C ON (C.customer_id = P.customer_id)"
                 + " WHERE D.RYOKIN_NO = @ryokin_no AND S.SLIP_DATE >= @beginday AND S.SLIP_DATE <= @endday ORDER BY C.customer_no";
-            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1))
             {
                 adapter.SelectCommand.Parameters.AddWithValue("@ryokin_no", tbx_ryokin_no.Text.Trim());
                 adapter.SelectCommand.Parameters.AddWithValue("@beginday", tbx_begindate.Text);

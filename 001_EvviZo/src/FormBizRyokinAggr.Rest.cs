@@ -137,7 +137,7 @@ namespace EvviZo
                 + " GROUP BY " + keys
                 + " ORDER BY " + (rbtn_order_by_kana.Checked ? "MIN(C.name_family_kana), MIN(C.name_first_kana)" : "C.customer_no");
             DataTable result = new DataTable();
-            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1))
             {
                 adapter.SelectCommand.Parameters.AddWithValue("@beginday", tbx_begindate.Text);
                 adapter.SelectCommand.Parameters.AddWithValue("@endday", tbx_enddate.Text + " 23:59:59");

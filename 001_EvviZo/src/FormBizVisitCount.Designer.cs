@@ -433,7 +433,7 @@ namespace EvviZo
             staff_list.Clear();
             petid_name_dict.Clear();
 
-            using (var da2 = new System.Data.SqlClient.SqlDataAdapter("SELECT STAFF_ID FROM " + TSD_DB.MST_PET_KIND, TSD_DB.tsd))
+            using (var da2 = new System.Data.SqlClient.SqlDataAdapter("SELECT STAFF_ID FROM " + TSD_DB.MST_PET_KIND, TSD_DB.ConnectionString2))
             {
                 try
                 {

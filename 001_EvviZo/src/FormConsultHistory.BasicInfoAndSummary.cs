@@ -28,7 +28,7 @@ namespace EvviZo
 			{
 				// No row is loaded on screen, so count the records stored for this patient. A
 				// count above zero means another user has registered one since this screen loaded.
-				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scDelete.Open();
 					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.Z + kk.ypz() + mta.w + kk.yqa(), scDelete))
@@ -55,7 +55,7 @@ namespace EvviZo
 				// Optimistic lock: the loaded row's update timestamp is compared with the current
 				// value in the database.
 				dr = myh.Rows[0];
-				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scExclusive.Open();
 					var dt = new System.Data.DataTable();
@@ -106,7 +106,7 @@ namespace EvviZo
 			System.Data.DataRow dr = null;
 			if (myi.Rows.Count == 0)
 			{
-				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scDelete.Open();
 					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.I + kk.ypz() + mta.w + kk.yqa(), scDelete))
@@ -129,7 +129,7 @@ namespace EvviZo
 				// The row held on screen is the one passed to the dialog, and its timestamp is the
 				// value compared below.
 				dr = myi.Rows[0];
-				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scExclusive.Open();
 					var dt = new System.Data.DataTable();
@@ -183,7 +183,7 @@ namespace EvviZo
 			try
 			{
 				mzl = new System.Data.DataTable();
-				using (var da = new System.Data.SqlClient.SqlDataAdapter(kk.ypv() + global::w.ac.wG + kk.yqa(), global::w.ac.tsd))
+				using (var da = new System.Data.SqlClient.SqlDataAdapter(kk.ypv() + global::w.ac.wG + kk.yqa(), global::w.ac.ConnectionString2))
 				{
 					da.Fill(mzl);
 				}
@@ -265,7 +265,7 @@ namespace EvviZo
 			// not just a partial result.
 			try
 			{
-				using (var scSelect = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var scSelect = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scSelect.Open();
 					var cmdSelect = scSelect.CreateCommand();

@@ -90,7 +90,7 @@ namespace EvviZo
 				sql = sql + " on A.ben_id=" + Conversions.ToString(this.mta.w);
 				sql = sql + " and A.ben_exam_id = B.ben_exam_id and A.delete_date is null and B.delete_date is null";
 
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
 				adapter.Fill(this.mvq);
 			} catch (Exception exception) {
 				ProjectData.SetProjectError(exception);
@@ -193,7 +193,7 @@ namespace EvviZo
 				sql = sql + " where format.delete_date is null and info.delete_date is null and name.delete_date is null";
 				sql = sql + " order by format.code,info.code,name.code";
 
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.tsd);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString2);
 				adapter.Fill(this.mvz);
 			} catch (Exception exception) {
 				ProjectData.SetProjectError(exception);
@@ -219,7 +219,7 @@ namespace EvviZo
 				sql = sql + " on A.ben_id=" + Conversions.ToString(ben_id);
 				sql = sql + " and A.ben_exam_id = B.ben_exam_id and A.delete_date is null and B.delete_date is null";
 
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
 				adapter.Fill(this.mwa);
 			} catch (Exception exception) {
 				ProjectData.SetProjectError(exception);
@@ -413,7 +413,7 @@ namespace EvviZo
 			sqlcmd += "A.ben_id=" + Conversions.ToString(this.mta.w);
 			sqlcmd += " and A.ben_exam_id = B.ben_exam_id";
 			sqlcmd += " order by blood_exam_id desc";
-			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sqlcmd, global::w.ac.Q)) {
+			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sqlcmd, global::w.ac.ConnectionString1)) {
 				System.Data.DataTable data_table = new System.Data.DataTable();
 				adapter.Fill(data_table);
 				foreach (System.Data.DataRow row in data_table.Rows) {
@@ -463,7 +463,7 @@ namespace EvviZo
 				}
 			}
 			sqlcmd += ")";
-			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sqlcmd, global::w.ac.Q);
+			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sqlcmd, global::w.ac.ConnectionString1);
 			System.Data.DataTable dt = new System.Data.DataTable();
 			adapter.Fill(dt);
 			System.Collections.Generic.List<double> list = new System.Collections.Generic.List<double>();
@@ -507,7 +507,7 @@ namespace EvviZo
 					}
 				}
 				stringBuilder.Append(") ");
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(stringBuilder.ToString(), global::w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(stringBuilder.ToString(), global::w.ac.ConnectionString1);
 				System.Data.DataTable dt = new System.Data.DataTable();
 				adapter.Fill(dt);
 				checked {

@@ -541,7 +541,7 @@ namespace EvviZo
 			var exists = false;
 			try
 			{
-				using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 
@@ -562,7 +562,7 @@ namespace EvviZo
 			var exists = false;
 			try
 			{
-				using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 
@@ -582,7 +582,7 @@ namespace EvviZo
 		private bool wue(string key, int number)
 		{
 			var exists = false;
-			using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_VACCINE, global::g.kk.ypz(), Conversions.ToString(mta.w), global::g.kk.anee(), (key ?? "").Replace("'", "''"), global::g.kk.aoqb(), Conversions.ToString(number), global::g.kk.yqa() };
 				var command = new global::System.Data.SqlClient.SqlCommand(string.Concat(SQL), connection);
@@ -609,7 +609,7 @@ namespace EvviZo
 			var matches = false;
 			{
 				var stored = "";
-				using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					var SQL = new[] { global::g.kk.aoqa(), global::w.ac.TBL_VACCINE, global::g.kk.acgt(), Conversions.ToString(id), global::g.kk.yqa() };
 					var command = new global::System.Data.SqlClient.SqlCommand(string.Concat(SQL), connection);

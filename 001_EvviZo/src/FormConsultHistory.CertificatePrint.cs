@@ -11,7 +11,7 @@ namespace EvviZo {
             bool matched = false;
             string stored = "";
 
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 var queryParts = new string[] {
@@ -62,7 +62,7 @@ namespace EvviZo {
         private bool y(int examId)
         {
             bool exists = false;
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 var queryParts = new string[] {
@@ -102,7 +102,7 @@ namespace EvviZo {
         private bool z(string keyValue)
         {
             bool exists = false;
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 var queryParts = new string[] {
@@ -148,7 +148,7 @@ namespace EvviZo {
         {
             bool matched = false;
             string stored = "";
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 var queryParts = new string[] {
@@ -196,7 +196,7 @@ namespace EvviZo {
         private bool __n6b86b273ff34fce19d6b804e(int commentId)
         {
             bool exists = false;
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 try
@@ -238,7 +238,7 @@ namespace EvviZo {
         {
             bool matched = false;
             string stored = "";
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 var queryParts = new string[] {
@@ -289,7 +289,7 @@ namespace EvviZo {
         private bool t(int examId)
         {
             bool exists = false;
-            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 var queryParts = new string[] {
@@ -329,7 +329,7 @@ namespace EvviZo {
         private string wvb(int dayIndex)
         {
             System.Data.DataTable table = new System.Data.DataTable();
-            System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(global::g.kk.ypv(), global::w.ac.we, global::g.kk.yqa()), global::w.ac.tsd);
+            System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(global::g.kk.ypv(), global::w.ac.we, global::g.kk.yqa()), global::w.ac.ConnectionString2);
             try
             {
                 adapter.Fill(table);
@@ -641,7 +641,7 @@ namespace EvviZo {
                 Conversions.ToString(settings.ghd),
                 global::g.kk.yqa()
             };
-            System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(queryParts), global::w.ac.Q);
+            System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(queryParts), global::w.ac.ConnectionString1);
             try
             {
                 System.Data.DataTable table = new System.Data.DataTable();
@@ -713,7 +713,7 @@ namespace EvviZo {
                 Conversions.ToString(settings.ghc),
                 global::g.kk.yqa()
             };
-            System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(queryParts), global::w.ac.Q);
+            System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(queryParts), global::w.ac.ConnectionString1);
             try
             {
                 adapter.Fill(table);

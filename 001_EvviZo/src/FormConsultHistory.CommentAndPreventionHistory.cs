@@ -36,7 +36,7 @@ namespace EvviZo
 					Conversions.ToString(consultId),
 					(string)g.kk.yqa()
 				};
-				var adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(sqlParts), w.ac.Q);
+				var adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(sqlParts), w.ac.ConnectionString1);
 				System.Data.DataTable table;
 				try
 				{
@@ -128,7 +128,7 @@ namespace EvviZo
 				}
 				else
 				{
-					var connection = new System.Data.SqlClient.SqlConnection(w.ac.Q);
+					var connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1);
 					try
 					{
 						System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -241,7 +241,7 @@ namespace EvviZo
 			{
 				string sql = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.anmp() + w.ac.TBL_CONSULT_HISTORY + g.kk.apfy();
 				sql = sql + g.kk.apfz() + Conversions.ToString(mta.w) + g.kk.anmr();
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
 				adapter.Fill(mup);
 			}
 			catch (Exception ex)
@@ -309,7 +309,7 @@ namespace EvviZo
 			var sql = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.ypz() + Conversions.ToString(mta.w);
 			sql = sql + g.kk.ajkc() + Conversions.ToString(vaccineType);
 			sql = sql + g.kk.abcc();
-			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.Q);
+			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
 			System.Data.DataTable table = new System.Data.DataTable();
 			adapter.Fill(table);
 			string vaccineValue = "";
@@ -330,7 +330,7 @@ namespace EvviZo
 				vaccineText2 = "";
 			}
 
-			var connection = new System.Data.SqlClient.SqlConnection(w.ac.Q);
+			var connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1);
 			try
 			{
 				System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -404,7 +404,7 @@ namespace EvviZo
 		private int GetVaccineCount(int petId)
 		{
 			int count = 0;
-			var connection = new System.Data.SqlClient.SqlConnection(w.ac.Q);
+			var connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1);
 			try
 			{
 				var sqlParts = new string[] {
@@ -488,7 +488,7 @@ namespace EvviZo
 			{
 				string sql = g.kk.ypv() + w.ac.TBL_FILARIA + g.kk.anmm() + w.ac.TBL_CONSULT_HISTORY + g.kk.aper();
 				sql = sql + g.kk.apes() + Conversions.ToString(mta.w) + g.kk.anmo();
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
 				adapter.Fill(muu);
 			}
 			catch (Exception ex)
@@ -572,7 +572,7 @@ namespace EvviZo
 		private void UpdatePetFilaria()
 		{
 			string[] sqlParts = new string[] { (string)g.kk.ypv(), w.ac.TBL_FILARIA, (string)g.kk.ypz(), Conversions.ToString(mta.w), (string)g.kk.abcm() };
-			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(sqlParts), w.ac.Q);
+			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(sqlParts), w.ac.ConnectionString1);
 			System.Data.DataTable table = new System.Data.DataTable();
 			adapter.Fill(table);
 			string filariaValue = "";
@@ -593,7 +593,7 @@ namespace EvviZo
 				filariaText2 = "";
 			}
 
-			var connection = new System.Data.SqlClient.SqlConnection(w.ac.Q);
+			var connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1);
 			try
 			{
 				System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -696,7 +696,7 @@ namespace EvviZo
 		private int GetFilariaCount(int petId)
 		{
 			int count = 0;
-			var connection = new System.Data.SqlClient.SqlConnection(w.ac.Q);
+			var connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1);
 			try
 			{
 				var sqlParts = new string[] {
@@ -757,7 +757,7 @@ namespace EvviZo
 			{
 				string sql = g.kk.ypv() + w.ac.TBL_NOMI + g.kk.anmj() + w.ac.TBL_CONSULT_HISTORY + g.kk.apdn();
 				sql = sql + g.kk.apdo() + Conversions.ToString(mta.w) + g.kk.anml();
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
 				adapter.Fill(mva);
 			}
 			catch (Exception ex)

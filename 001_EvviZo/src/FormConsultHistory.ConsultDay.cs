@@ -40,7 +40,7 @@ namespace EvviZo
 			List<int> shown = new List<int>();
 			try
 			{
-				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					SqlCommand command = connection.CreateCommand();
@@ -98,7 +98,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					SqlCommand command = connection.CreateCommand();
@@ -132,7 +132,7 @@ namespace EvviZo
 			int itemId;
 			try
 			{
-				using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					SqlCommand command = connection.CreateCommand();

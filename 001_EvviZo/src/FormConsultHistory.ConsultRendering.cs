@@ -91,7 +91,7 @@ namespace EvviZo
                 str6 = Conversions.ToString(dataRow[(string)ResourceStrings.anth()]).Replace((string)ResourceStrings.ypq(), (string)ResourceStrings.anrp());
                 str7 = Conversions.ToString(dataRow[(string)ResourceStrings.anti()]).Replace((string)ResourceStrings.ypq(), (string)ResourceStrings.anrp());
                 DataRow dataRow2 = null;
-                SqlDataAdapter sqlDataAdapter = new SqlDataAdapter((string)ResourceStrings.ypv() + AppConfig.O + (string)ResourceStrings.angq() + Conversions.ToString(num2) + (string)ResourceStrings.yqa(), AppConfig.Q);
+                SqlDataAdapter sqlDataAdapter = new SqlDataAdapter((string)ResourceStrings.ypv() + AppConfig.O + (string)ResourceStrings.angq() + Conversions.ToString(num2) + (string)ResourceStrings.yqa(), AppConfig.ConnectionString1);
                 try
                 {
                     DataTable dataTable = new DataTable();
@@ -162,7 +162,7 @@ namespace EvviZo
                 int num3 = 0;
                 int num4 = 0;
                 int num5 = 0;
-                SqlConnection sqlConnection = new SqlConnection(AppConfig.Q);
+                SqlConnection sqlConnection = new SqlConnection(AppConfig.ConnectionString1);
                 try
                 {
                     sqlConnection.Open();
@@ -429,7 +429,7 @@ namespace EvviZo
                 num2 = -1;
             }
             int recordId = num2;
-            SqlDataAdapter sqlDataAdapter = new SqlDataAdapter((string)ResourceStrings.ypv() + AppConfig.O + (string)ResourceStrings.angq() + Conversions.ToString(recordId) + (string)ResourceStrings.yqa(), AppConfig.Q);
+            SqlDataAdapter sqlDataAdapter = new SqlDataAdapter((string)ResourceStrings.ypv() + AppConfig.O + (string)ResourceStrings.angq() + Conversions.ToString(recordId) + (string)ResourceStrings.yqa(), AppConfig.ConnectionString1);
             DataRow dataRow2;
             try
             {

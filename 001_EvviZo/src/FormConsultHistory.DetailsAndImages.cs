@@ -329,7 +329,7 @@ namespace EvviZo
             {
                 // The stored image is fetched whether or not annotations were already burned into
                 // it.
-                using (SqlDataAdapter sda1 = new SqlDataAdapter(g.kk.anhe() + w.ac.wH + g.kk.anhf() + Conversions.ToString(maxheight) + g.kk.yqa(), w.ac.tsd))
+                using (SqlDataAdapter sda1 = new SqlDataAdapter(g.kk.anhe() + w.ac.wH + g.kk.anhf() + Conversions.ToString(maxheight) + g.kk.yqa(), w.ac.ConnectionString2))
                 {
                     DataTable dt = new DataTable();
                     sda1.Fill(dt);
@@ -660,7 +660,7 @@ namespace EvviZo
 
                 // 同じ来院の場合を想定して既存があるか確認する
                 DataTable dt = new DataTable();
-                SqlDataAdapter sda = new SqlDataAdapter(g.kk.ypv() + w.ac.TBL_IMAGES + g.kk.ahaz() + Conversions.ToString(val1) + g.kk.yqa(), w.ac.Q);
+                SqlDataAdapter sda = new SqlDataAdapter(g.kk.ypv() + w.ac.TBL_IMAGES + g.kk.ahaz() + Conversions.ToString(val1) + g.kk.yqa(), w.ac.ConnectionString1);
                 sda.Fill(dt);
                 sda.Dispose();
                 int imageindex = 1;
@@ -679,7 +679,7 @@ namespace EvviZo
                 string beforefilename = val3;
 
                 // image保存
-                using (SqlConnection sqlConnection = new SqlConnection(w.ac.Q))
+                using (SqlConnection sqlConnection = new SqlConnection(w.ac.ConnectionString1))
                 {
                     {
                         sqlConnection.Open();

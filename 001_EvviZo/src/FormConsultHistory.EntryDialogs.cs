@@ -1008,7 +1008,7 @@ namespace EvviZo
 				SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(new string[]
 				{
 					(string)global::g.kk.apmk() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.amzw() + (targetDate ?? string.Empty).Replace("'", "''") + (string)global::g.kk.ydw()
-				}[0], global::w.ac.Q);
+				}[0], global::w.ac.ConnectionString1);
 				DataTable dataTable = new DataTable();
 				sqlDataAdapter.Fill(dataTable);
 				bool flag = dataTable.Rows.Count == 0;
@@ -1044,7 +1044,7 @@ namespace EvviZo
 				SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(new string[]
 				{
 					(string)global::g.kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.amzw() + (targetDate ?? string.Empty).Replace("'", "''") + (string)global::g.kk.ydw()
-				}[0], global::w.ac.Q);
+				}[0], global::w.ac.ConnectionString1);
 				try
 				{
 					DataTable dataTable = new DataTable();

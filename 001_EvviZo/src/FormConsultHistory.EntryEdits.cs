@@ -16,7 +16,7 @@ namespace EvviZo
 				if (flag2)
 				{
 					mtc = frm_vital_edit.ds_vtl;
-					System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+					System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
 						cn.Open();
@@ -152,7 +152,7 @@ namespace EvviZo
 						new System.Data.SqlClient.SqlDataAdapter(
 								kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + kk.ypz()
 								+ Conversions.ToString(mta.w) + kk.amzw() + this_date + kk.ydw(),
-								global::w.ac.Q);
+								global::w.ac.ConnectionString1);
 				try
 				{
 					System.Data.DataTable dataTable = new System.Data.DataTable();
@@ -212,7 +212,7 @@ namespace EvviZo
 			try
 			{
 				System.Data.SqlClient.SqlConnection sqlConnection =
-						new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+						new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					System.Data.SqlClient.SqlCommand sqlCommand = new System.Data.SqlClient.SqlCommand(
@@ -252,7 +252,7 @@ namespace EvviZo
 							new System.Data.SqlClient.SqlDataAdapter(
 									kk.ypv() + global::w.ac.TBL_VACCINE + kk.acgt()
 									                                   + Conversions.ToString(vac_id) +
-									                                   kk.yqa(), global::w.ac.Q);
+									                                   kk.yqa(), global::w.ac.ConnectionString1);
 					sqlDataAdapter.Fill(dataTable);
 					System.Data.DataRow dataRow = dataTable.Rows[0];
 					bool flag2 = Operators.CompareString(
@@ -328,7 +328,7 @@ namespace EvviZo
 						new System.Data.SqlClient.SqlDataAdapter(
 								kk.ypv() + global::w.ac.TBL_FILARIA + kk.acfc()
 								                                   + Conversions.ToString(tag_data) +
-								                                   kk.yqa(), global::w.ac.Q);
+								                                   kk.yqa(), global::w.ac.ConnectionString1);
 				try
 				{
 					sqlDataAdapter.Fill(dataTable);
@@ -413,7 +413,7 @@ namespace EvviZo
 				string sql = kk.ypv() + global::w.ac.TBL_NOMI + kk.alja()
 				                      + Conversions.ToString(tag_data) + kk.yqa();
 				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter =
-						new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q);
+						new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
 				try
 				{
 					sqlDataAdapter.Fill(dataTable);
@@ -501,7 +501,7 @@ namespace EvviZo
 						new System.Data.SqlClient.SqlDataAdapter(
 								kk.ypv() + global::w.ac.TBL_KYOKEN + kk.anym()
 								         + Conversions.ToString(tag_data) +
-								         kk.yqa(), global::w.ac.Q);
+								         kk.yqa(), global::w.ac.ConnectionString1);
 				try
 				{
 					sqlDataAdapter.Fill(dataTable);
@@ -536,7 +536,7 @@ namespace EvviZo
 			System.Data.SqlClient.SqlDataAdapter sqlDataAdapter =
 					new System.Data.SqlClient.SqlDataAdapter(
 							kk.ypv() + global::w.ac.MST_HEALTH_CENTER + kk.aame(),
-							global::w.ac.tsd);
+							global::w.ac.ConnectionString2);
 			System.Data.DataTable dataTable = new System.Data.DataTable();
 			try
 			{
@@ -569,7 +569,7 @@ namespace EvviZo
 			}
 
 			System.Data.SqlClient.SqlConnection sqlConnection =
-					new System.Data.SqlClient.SqlConnection(global::w.ac.tsd);
+					new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString2);
 			try
 			{
 				sqlConnection.Open();
@@ -707,7 +707,7 @@ namespace EvviZo
 					string sql = kk.ypv() + global::w.ac.TBL_NEKO_EXAM + kk.anye()
 					                      + Conversions.ToString(neko_exam_id) + kk.yqa();
 					System.Data.SqlClient.SqlDataAdapter sqlDataAdapter =
-							new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q);
+							new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
 					System.Data.DataTable dataTable = new System.Data.DataTable();
 					sqlDataAdapter.Fill(dataTable);
 					System.Data.DataRow dataRow = dataTable.Rows[0];

@@ -40,7 +40,7 @@ namespace EvviZo
 			query.Append((string)g.kk.aoeo());
 			query.Append((string)g.kk.yqa());
 			DataTable dataTable = new DataTable();
-			SqlDataAdapter adapter = new SqlDataAdapter(query.ToString(), global::w.ac.Q);
+			SqlDataAdapter adapter = new SqlDataAdapter(query.ToString(), global::w.ac.ConnectionString1);
 			try
 			{
 				adapter.Fill(dataTable);
@@ -71,7 +71,7 @@ namespace EvviZo
 				DataTable dataTable = new DataTable();
 				try
 				{
-					SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_FILA_EXAM + (string)g.kk.anap() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.Q);
+					SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_FILA_EXAM + (string)g.kk.anap() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.ConnectionString1);
 					try
 					{
 						adapter.Fill(dataTable);
@@ -113,7 +113,7 @@ namespace EvviZo
 		private string x(int examId, DataRow row)
 		{
 			string template = "";
-			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aoeg() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aoeg() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 			DataTable dataTable;
 			try
 			{
@@ -175,7 +175,7 @@ namespace EvviZo
 		private string c(int examId, DataRow row)
 		{
 			string template = "";
-			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 			DataTable dataTable;
 			try
 			{
@@ -277,7 +277,7 @@ namespace EvviZo
 		private string wvl(int examId)
 		{
 			DataTable dataTable = new DataTable();
-			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.Q);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.ConnectionString1);
 			try
 			{
 				adapter.Fill(dataTable);
@@ -298,7 +298,7 @@ namespace EvviZo
 			else
 			{
 				string template = "";
-				SqlDataAdapter templateAdapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+				SqlDataAdapter templateAdapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 				DataTable templateTable;
 				try
 				{
@@ -430,7 +430,7 @@ namespace EvviZo
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
-			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aody() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aody() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 			DataTable dataTable;
 			try
 			{
@@ -531,7 +531,7 @@ namespace EvviZo
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
-			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aody() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aody() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 			DataTable dataTable;
 			try
 			{
@@ -649,7 +649,7 @@ namespace EvviZo
 					Conversions.ToString(examId),
 					(string)g.kk.yqa()
 				};
-				SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(query), global::w.ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(query), global::w.ac.ConnectionString1);
 				try
 				{
 					adapter.Fill(dataTable);
@@ -698,7 +698,7 @@ namespace EvviZo
 					Conversions.ToString(examId),
 					(string)g.kk.yqa()
 				};
-				SqlDataAdapter adapter2 = new SqlDataAdapter(string.Concat(query), global::w.ac.Q);
+				SqlDataAdapter adapter2 = new SqlDataAdapter(string.Concat(query), global::w.ac.ConnectionString1);
 				try
 				{
 					adapter2.Fill(dataTable);
@@ -803,7 +803,7 @@ namespace EvviZo
 			{
 				return "";
 			}
-			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodw() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodw() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 			try
 			{
 				DataTable dataTable = new DataTable();
@@ -822,7 +822,7 @@ namespace EvviZo
 			template = wvf(template);
 			StringBuilder body = new StringBuilder();
 			string itemTemplate = "";
-			SqlDataAdapter itemAdapter = new SqlDataAdapter((string)g.kk.aodx() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.tsd);
+			SqlDataAdapter itemAdapter = new SqlDataAdapter((string)g.kk.aodx() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
 			try
 			{
 				DataTable itemTable = new DataTable();

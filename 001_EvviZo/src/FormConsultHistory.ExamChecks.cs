@@ -28,7 +28,7 @@ namespace EvviZo
 		private bool VaccineIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_VACCINE + (string)g.kk.acgt() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -53,7 +53,7 @@ namespace EvviZo
 		private bool FilariaExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_FILARIA + (string)g.kk.ypz() + Conversions.ToString(mta.w) + (string)g.kk.aopz() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
 				try
@@ -79,7 +79,7 @@ namespace EvviZo
 		{
 			bool matches = false;
 			string stored = "";
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.aopy() + w.ac.TBL_FILARIA + (string)g.kk.acfc() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -106,7 +106,7 @@ namespace EvviZo
 		private bool FilariaIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_FILARIA + (string)g.kk.acfc() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -131,7 +131,7 @@ namespace EvviZo
 		private bool NomiExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_NOMI + (string)g.kk.ypz() + Conversions.ToString(mta.w) + (string)g.kk.aopx() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
 				try
@@ -157,7 +157,7 @@ namespace EvviZo
 		{
 			bool matches = false;
 			string stored = "";
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.aopw() + w.ac.TBL_NOMI + (string)g.kk.alja() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -184,7 +184,7 @@ namespace EvviZo
 		private bool NomiIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_NOMI + (string)g.kk.alja() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -209,7 +209,7 @@ namespace EvviZo
 		private bool KyokenExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_KYOKEN + (string)g.kk.ypz() + Conversions.ToString(mta.w) + (string)g.kk.aopv() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
 				try
@@ -235,7 +235,7 @@ namespace EvviZo
 		{
 			bool matches = false;
 			string stored = "";
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.aopu() + w.ac.TBL_KYOKEN + (string)g.kk.anym() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -262,7 +262,7 @@ namespace EvviZo
 		private bool KyokenIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_KYOKEN + (string)g.kk.anym() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -287,7 +287,7 @@ namespace EvviZo
 		private bool FilaExamExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				string sql = (string)g.kk.yxz() + w.ac.TBL_FILA_EXAM + (string)g.kk.aops() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopt() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
@@ -314,7 +314,7 @@ namespace EvviZo
 		{
 			bool matches = false;
 			string stored = "";
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.aopr() + w.ac.TBL_FILA_EXAM + (string)g.kk.anap() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -341,7 +341,7 @@ namespace EvviZo
 		private bool FilaExamIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_FILA_EXAM + (string)g.kk.anap() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -366,7 +366,7 @@ namespace EvviZo
 		private bool NekoExamExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				string sql = (string)g.kk.yxz() + w.ac.TBL_NEKO_EXAM + (string)g.kk.aopp() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopq() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
@@ -393,7 +393,7 @@ namespace EvviZo
 		{
 			bool matches = false;
 			string stored = "";
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.aopo() + w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -420,7 +420,7 @@ namespace EvviZo
 		private bool NekoExamIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -445,7 +445,7 @@ namespace EvviZo
 		private bool BenExamExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				string sql = (string)g.kk.yxz() + w.ac.TBL_BEN_EXAM + (string)g.kk.aohy() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopn() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
@@ -472,7 +472,7 @@ namespace EvviZo
 		{
 			bool matches = false;
 			string stored = "";
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.aopm() + w.ac.TBL_BEN_EXAM + (string)g.kk.anyg() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -499,7 +499,7 @@ namespace EvviZo
 		private bool BenExamIdExists(int id)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_BEN_EXAM + (string)g.kk.anyg() + Conversions.ToString(id) + (string)g.kk.yqa(), connection);
 				try
@@ -524,7 +524,7 @@ namespace EvviZo
 		private bool NyoExamExists(string value)
 		{
 			bool exists = false;
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
 				string sql = (string)g.kk.yxz() + w.ac.TBL_NYO_EXAM + (string)g.kk.aohu() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopl() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);

@@ -359,7 +359,7 @@ namespace EvviZo
 			{
 				string iImageKit = Conversions.ToString(itemROW[global::g.kk.anja()]);
 				int key_id = Conversions.ToInteger(itemROW[global::g.kk.abtd()]);
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					sqlConnection.Open();

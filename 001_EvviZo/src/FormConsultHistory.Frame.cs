@@ -698,7 +698,7 @@ namespace EvviZo
                 try
                 {
                     var parts = new string[] { (string)global::g.kk.apmk(), global::w.ac.TBL_CONSULT_HISTORY, (string)global::g.kk.ypz(), Conversions.ToString(consultId), (string)global::g.kk.amzw(), value?.Replace("'", "''"), (string)global::g.kk.ydw() };
-                    var adapter = new SqlDataAdapter(string.Concat(parts), global::w.ac.Q);
+                    var adapter = new SqlDataAdapter(string.Concat(parts), global::w.ac.ConnectionString1);
                     var table = new DataTable();
                     adapter.Fill(table);
                     if (table.Rows.Count == 0)

@@ -174,7 +174,7 @@ namespace EvviZo
 			System.Data.DataTable hosp = new System.Data.DataTable();
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -215,7 +215,7 @@ namespace EvviZo
 			}
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -316,7 +316,7 @@ namespace EvviZo
 			string date = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]);
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
@@ -1590,7 +1590,7 @@ namespace EvviZo
 			}
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();

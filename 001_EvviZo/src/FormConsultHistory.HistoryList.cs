@@ -26,7 +26,7 @@ namespace EvviZo
 			}
 
 			List<string> list = new List<string>();
-			SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ahaz() + Conversions.ToString(historyId), global::w.ac.Q);
+			SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ahaz() + Conversions.ToString(historyId), global::w.ac.ConnectionString1);
 			try
 			{
 				DataTable dataTable = new DataTable();
@@ -82,7 +82,7 @@ namespace EvviZo
 				text = prefix + (string)global::g.kk.apmy() + text + (string)global::g.kk.ydw();
 				text = text + (string)global::g.kk.aplr() + DateAndTime.Now.ToString((string)global::g.kk.zfl()) + (string)global::g.kk.ydw();
 				text = text + (string)global::g.kk.ahaz() + Conversions.ToString(historyId);
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					SqlCommand sqlCommand = new SqlCommand(text, sqlConnection);
@@ -123,7 +123,7 @@ namespace EvviZo
 
 		private bool CheckHistoryCount()
 		{
-			SqlDataAdapter sqlDataAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY, global::w.ac.Q);
+			SqlDataAdapter sqlDataAdapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY, global::w.ac.ConnectionString1);
 			DataTable dataTable = new DataTable();
 			sqlDataAdapter.Fill(dataTable);
 			int count = dataTable.Rows.Count;
@@ -197,7 +197,7 @@ namespace EvviZo
 		internal int FindHistoryId(int petId, string date)
 		{
 			string commandText = (string)global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.alcf() + Conversions.ToString(petId) + (string)global::g.kk.apmm() + date + (string)global::g.kk.aapp();
-			SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(commandText, global::w.ac.Q);
+			SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(commandText, global::w.ac.ConnectionString1);
 			DataTable dataTable = new DataTable();
 			sqlDataAdapter.Fill(dataTable);
 			int result;
@@ -220,7 +220,7 @@ namespace EvviZo
 			int historyId;
 			try
 			{
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					SqlCommand sqlCommand = new SqlCommand((string)global::g.kk.apmk() + tableName + (string)global::g.kk.afxz() + keyColumn + (string)global::g.kk.acce() + Conversions.ToString(itemId), sqlConnection);
@@ -248,7 +248,7 @@ namespace EvviZo
 				string items = "";
 				try
 				{
-					SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.Q);
+					SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
 						SqlCommand sqlCommand2 = new SqlCommand((string)global::g.kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ahaz() + Conversions.ToString(historyId), sqlConnection2);
@@ -310,7 +310,7 @@ namespace EvviZo
 					sql = sql + (string)global::g.kk.apbr() + joined + (string)global::g.kk.ydw();
 					sql = sql + (string)global::g.kk.aplr() + DateAndTime.Now.ToString((string)global::g.kk.zfl()) + (string)global::g.kk.ydw();
 					sql = sql + (string)global::g.kk.ahaz() + Conversions.ToString(historyId);
-					SqlConnection sqlConnection3 = new SqlConnection(global::w.ac.Q);
+					SqlConnection sqlConnection3 = new SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
 						SqlCommand sqlCommand3 = new SqlCommand(sql, sqlConnection3);
@@ -335,7 +335,7 @@ namespace EvviZo
 			}
 			try
 			{
-				SqlConnection sqlConnection4 = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection4 = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					string deleteSql = (string)global::g.kk.yyl() + tableName + (string)global::g.kk.afxz() + keyColumn + (string)global::g.kk.acce() + Conversions.ToString(itemId) + (string)global::g.kk.yqa();
@@ -494,7 +494,7 @@ namespace EvviZo
 			}
 			try
 			{
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					SqlCommand sqlCommand = sqlConnection.CreateCommand();
@@ -526,7 +526,7 @@ namespace EvviZo
 			}
 			try
 			{
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					sqlConnection.Open();

@@ -1071,7 +1071,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
     {
         try
         {
-            var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 // The finally block below disposes the connection, even when Open or either

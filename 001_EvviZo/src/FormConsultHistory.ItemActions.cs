@@ -456,7 +456,7 @@ namespace EvviZo
                     // トランザクションを作成する
                     try
                     {
-                        using (SqlConnection sql_con = new SqlConnection(global::w.ac.Q))
+                        using (SqlConnection sql_con = new SqlConnection(global::w.ac.ConnectionString1))
                         {
                             sql_con.Open();
                             SqlCommand sql_cmd = sql_con.CreateCommand();

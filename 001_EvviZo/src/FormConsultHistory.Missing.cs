@@ -422,7 +422,7 @@ namespace EvviZo
 		private void createHeartGuardFirstSettingToolStripMenuItem(int p0)
 		{
 			System.Data.DataTable table = new System.Data.DataTable();
-			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_VACCINE + global::g.kk.acgt() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0) + global::g.kk.yqa(), global::w.ac.Q))
+			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_VACCINE + global::g.kk.acgt() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0) + global::g.kk.yqa(), global::w.ac.ConnectionString1))
 			{
 				adapter.Fill(table);
 			}
@@ -636,7 +636,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					connection.Open();
 					return GetHistoryId(p0, connection.CreateCommand()) != -1;
@@ -957,7 +957,7 @@ namespace EvviZo
 				return;
 			}
 			// The pet's filaria exams are read again (x), then the certificate opens for the exam.
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
 				x(connection.CreateCommand());
@@ -1224,7 +1224,7 @@ namespace EvviZo
 		// of its own.
 		private void ReadKarteTable(Action<System.Data.SqlClient.SqlCommand> read)
 		{
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
 				read(connection.CreateCommand());
@@ -1440,7 +1440,7 @@ namespace EvviZo
 		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
 		private int x(string p0)
 		{
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
 				return GetHistoryId(p0, connection.CreateCommand());

@@ -222,7 +222,7 @@ namespace EvviZo
 			DataTable dt = new DataTable();
 			// Disposing the adapter in finally runs even when Fill throws. The exception still
 			// reaches the caller.
-			var withBlock = new SqlDataAdapter(strSQL.ToString(), global::w.ac.Q);
+			var withBlock = new SqlDataAdapter(strSQL.ToString(), global::w.ac.ConnectionString1);
 			try
 			{
 				withBlock.Fill(dt);
@@ -378,7 +378,7 @@ namespace EvviZo
 			strSQL.Append((string)global::g.kk.yqa());
 
 			DataTable dt = new DataTable();
-			var withBlock = new SqlDataAdapter(strSQL.ToString(), global::w.ac.Q);
+			var withBlock = new SqlDataAdapter(strSQL.ToString(), global::w.ac.ConnectionString1);
 			try
 			{
 				withBlock.Fill(dt);
@@ -508,7 +508,7 @@ namespace EvviZo
 			strSQL.Append((string)global::g.kk.yqa());
 
 			DataTable dt = new DataTable();
-			var withBlock = new SqlDataAdapter(strSQL.ToString(), global::w.ac.Q);
+			var withBlock = new SqlDataAdapter(strSQL.ToString(), global::w.ac.ConnectionString1);
 			try
 			{
 				withBlock.Fill(dt);
@@ -536,7 +536,7 @@ namespace EvviZo
 			if (dr.Length == 0) { return ""; }
 
 			string returnRaw = "";
-			var withBlock = new SqlDataAdapter((string)global::g.kk.aodk() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.tsd);
+			var withBlock = new SqlDataAdapter((string)global::g.kk.aodk() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
 			try
 			{
 				DataTable dt = new DataTable();

@@ -110,7 +110,7 @@ namespace EvviZo
 				{
 					// HOSP_NO is an int, so concatenating it into the SQL cannot inject text.
 					string selectCommandText = "SELECT * FROM " + ac.TBL_FILA_EXAM + " " + "WHERE HOSP_NO = " + Conversions.ToString(nHospNo) + " " + "ORDER BY PART_SEQ ASC";
-					SqlDataAdapter selectCommand = new SqlDataAdapter(selectCommandText, ac.Q);
+					SqlDataAdapter selectCommand = new SqlDataAdapter(selectCommandText, ac.ConnectionString1);
 					try
 					{
 						selectCommand.Fill(dataTable);
@@ -1009,7 +1009,7 @@ namespace EvviZo
 			{
 				// The template table must return at least one row; if it returns none, Rows[0]
 				// throws. The adapter is disposed even when Fill fails.
-				SqlDataAdapter sqlDataAdapter = new SqlDataAdapter("SELECT * FROM " + ac.wG + (string)kk.yqa(), ac.tsd);
+				SqlDataAdapter sqlDataAdapter = new SqlDataAdapter("SELECT * FROM " + ac.wG + (string)kk.yqa(), ac.ConnectionString2);
 				string text;
 				DataTable dataTable;
 				try

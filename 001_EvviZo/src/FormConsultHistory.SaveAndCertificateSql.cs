@@ -250,7 +250,7 @@ namespace EvviZo
 			private string BuildFilariaSql(DialogFilariaAddEdit Obj, int Num)
 			{
 				int num = 0;
-				SqlConnection sqlConnection = new SqlConnection(AppConfig.Q);
+				SqlConnection sqlConnection = new SqlConnection(AppConfig.ConnectionString1);
 				try
 				{
 					sqlConnection.Open();
@@ -321,7 +321,7 @@ namespace EvviZo
 			{
 				string nomi_date = Obj.nomi_date.Replace(ResourceStrings.ydw(), ResourceStrings.yry());
 				int num = 0;
-				SqlConnection sqlConnection = new SqlConnection(AppConfig.Q);
+				SqlConnection sqlConnection = new SqlConnection(AppConfig.ConnectionString1);
 				try
 				{
 					sqlConnection.Open();

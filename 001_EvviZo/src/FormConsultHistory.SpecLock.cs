@@ -129,7 +129,7 @@ namespace EvviZo
             cmstr[4] = (string)g.kk.yqa();
             try
             {
-                SqlDataAdapter da = new SqlDataAdapter(string.Concat(cmstr), ac.tsd);
+                SqlDataAdapter da = new SqlDataAdapter(string.Concat(cmstr), ac.ConnectionString2);
                 try
                 {
                     DataTable img_tbl = new DataTable();
@@ -230,7 +230,7 @@ namespace EvviZo
 
             try
             {
-                using (SqlConnection cn = new SqlConnection(ac.Q))
+                using (SqlConnection cn = new SqlConnection(ac.ConnectionString1))
                 {
                     cn.Open();
                     //数値
@@ -359,7 +359,7 @@ namespace EvviZo
                 //他ホストがロックか確認
                 if (EtcFunction.IsLocking_AnotherUser(specID, My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr))
                 {
-                    using (SqlDataAdapter da = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(specID), ac.Q))
+                    using (SqlDataAdapter da = new SqlDataAdapter((string)g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)g.kk.yxq() + Conversions.ToString(specID), ac.ConnectionString1))
                     {
                         da.Fill(dt2);
                     }
@@ -400,7 +400,7 @@ namespace EvviZo
 
                 bool deleteFlg = false;
                 string tmpLockName = "";
-                using (SqlConnection dbConnect = new SqlConnection(ac.Q))
+                using (SqlConnection dbConnect = new SqlConnection(ac.ConnectionString1))
                 {
                     dbConnect.Open();
                     SqlCommand dbCommand = dbConnect.CreateCommand();
@@ -534,7 +534,7 @@ namespace EvviZo
         {
             try
             {
-                using (SqlConnection cn = new SqlConnection(ac.Q))
+                using (SqlConnection cn = new SqlConnection(ac.ConnectionString1))
                 {
                     cn.Open();
                     SqlCommand cm = cn.CreateCommand();

@@ -42,7 +42,7 @@ namespace EvviZo
 				bool result;
 				try
 				{
-					SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+					SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
                     try
                     {
                         sqlConnection.Open();

@@ -20,7 +20,7 @@ namespace EvviZo
 				string fileName = Conversions.ToString(row[(string)global::g.kk.aazh()]);
 				bool needsRefresh = false;
 				System.Data.DataTable cached = new System.Data.DataTable();
-				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.anem() + global::w.ac.l + (string)global::g.kk.anen() + Conversions.ToString(bvcd) + (string)global::g.kk.aneo() + Conversions.ToString(classNumber) + (string)global::g.kk.yqa(), global::w.ac.Q);
+				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.anem() + global::w.ac.l + (string)global::g.kk.anen() + Conversions.ToString(bvcd) + (string)global::g.kk.aneo() + Conversions.ToString(classNumber) + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1);
 				try
 				{
 					adapter.Fill(cached);
@@ -109,7 +109,7 @@ namespace EvviZo
 								sql.Append((string)global::g.kk.zfi() + storedName + (string)global::g.kk.ydw());
 								sql.Append((string)global::g.kk.ytg());
 							}
-							System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+							System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 							try
 							{
 								connection.Open();
@@ -371,7 +371,7 @@ namespace EvviZo
 			System.Data.DataRow historyRow = null;
 			if (this.nag.Rows.Count == 0)
 			{
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					connection.Open();
@@ -404,7 +404,7 @@ namespace EvviZo
 			else
 			{
 				historyRow = this.nag.Rows[0];
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					connection.Open();
@@ -459,7 +459,7 @@ namespace EvviZo
 			string result = "";
 			try
 			{
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					connection.Open();

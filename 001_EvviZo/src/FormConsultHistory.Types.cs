@@ -44,7 +44,7 @@ namespace EvviZo
             // must already be valid for the SQL being built.
             string sql = (string)kk.ypv() + ac.TBL_CONSULT_HISTORY + (string)kk.ypz() + id.ToString()
                 + (string)kk.amzw() + key + (string)kk.ydw();
-            SqlDataAdapter adapter = new SqlDataAdapter(sql, ac.Q);
+            SqlDataAdapter adapter = new SqlDataAdapter(sql, ac.ConnectionString1);
             DataTable table = new DataTable();
             adapter.Fill(table);
             // With no matching row, or a DBNull in the column, the count is 0.
@@ -106,7 +106,7 @@ namespace EvviZo
                 try
                 {
                     string sql = (string)kk.aova() + ac.MST_BLOOD_EXAM_USER + (string)kk.aovb() + itemNo + (string)kk.yqa();
-                    SqlDataAdapter adapter = new SqlDataAdapter(sql, ac.tsd);
+                    SqlDataAdapter adapter = new SqlDataAdapter(sql, ac.ConnectionString2);
                     DataTable table = new DataTable();
                     adapter.Fill(table);
                     name = Convert.ToString(table.Rows[0][0]);

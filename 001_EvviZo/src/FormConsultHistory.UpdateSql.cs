@@ -184,7 +184,7 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					sqlConnection.Open();
 					text = Conversions.ToString(new SqlCommand((string)global::g.kk.anfv() + global::w.ac.B + (string)global::g.kk.anfw() + Conversions.ToString(medicode) + ";", sqlConnection).ExecuteScalar());
@@ -208,7 +208,7 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					sqlConnection.Open();
 					text = Conversions.ToString(new SqlCommand((string)global::g.kk.anft() + global::w.ac.TBL_COMMENT + (string)global::g.kk.anfu() + Conversions.ToString(sheetId) + ";", sqlConnection).ExecuteScalar());
@@ -232,7 +232,7 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					sqlConnection.Open();
 					text = Conversions.ToString(new SqlCommand((string)global::g.kk.anfr() + global::w.ac.p + (string)global::g.kk.anfs() + Conversions.ToString(bcid) + ";", sqlConnection).ExecuteScalar());
@@ -265,7 +265,7 @@ namespace EvviZo
 					string value2 = "";
 					bool flag = false;
 					DataTable dataTable = new DataTable();
-					using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
+					using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1))
 					{
 						sqlConnection.Open();
 						SqlCommand sqlCommand = sqlConnection.CreateCommand();
@@ -353,7 +353,7 @@ namespace EvviZo
 									stringBuilder.Append((string)global::g.kk.zfi() + str + (string)global::g.kk.ydw());
 									stringBuilder.Append(");");
 								}
-								using (SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.Q))
+								using (SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.ConnectionString1))
 								{
 									sqlConnection2.Open();
 									SqlCommand sqlCommand3 = sqlConnection2.CreateCommand();
@@ -427,7 +427,7 @@ namespace EvviZo
 						string text3 = Conversions.ToString(dr["hash_code"]);
 						bool flag = false;
 						DataTable dataTable = new DataTable();
-						using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q))
+						using (SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1))
 						{
 							sqlConnection.Open();
 							SqlCommand sqlCommand = sqlConnection.CreateCommand();
@@ -501,7 +501,7 @@ namespace EvviZo
 										stringBuilder.Append((string)global::g.kk.zfi() + str + (string)global::g.kk.ydw());
 										stringBuilder.Append(");");
 									}
-									using (SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.Q))
+									using (SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.ConnectionString1))
 									{
 										sqlConnection2.Open();
 										SqlCommand sqlCommand3 = sqlConnection2.CreateCommand();

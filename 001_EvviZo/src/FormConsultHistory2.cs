@@ -45,7 +45,7 @@ namespace EvviZo {
         
         private global::System.String x(global::System.Data.DataRow row) {
             global::System.String format = "";
-            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aofi() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.tsd);
+            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aofi() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
                 global::System.Data.DataTable table = new global::System.Data.DataTable();
                 adapter.Fill(table);
@@ -85,7 +85,7 @@ namespace EvviZo {
         
         private global::System.String c(global::System.Data.DataRow row) {
             global::System.String format = "";
-            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoff() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.tsd);
+            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoff() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
                 global::System.Data.DataTable table = new global::System.Data.DataTable();
                 adapter.Fill(table);
@@ -249,7 +249,7 @@ namespace EvviZo {
             }
             try {
                 vital = dialog.ds_vtl;
-                global::System.Data.SqlClient.SqlConnection cn = new global::System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                global::System.Data.SqlClient.SqlConnection cn = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try {
                     cn.Open();
                     global::System.Data.SqlClient.SqlCommand cmd = cn.CreateCommand();
@@ -297,7 +297,7 @@ namespace EvviZo {
         
         private global::System.String wvh(global::System.Int32 examId) {
             global::System.Data.DataTable comments = new global::System.Data.DataTable();
-            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_COMMENT + (string)global::g.kk.anfu() + Conversions.ToString(examId) + (string)global::g.kk.yqa(), global::w.ac.Q);
+            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_COMMENT + (string)global::g.kk.anfu() + Conversions.ToString(examId) + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1);
             try {
                 adapter.Fill(comments);
             }
@@ -310,7 +310,7 @@ namespace EvviZo {
                 return "";
             }
             global::System.String format = "";
-            global::System.Data.SqlClient.SqlDataAdapter formatAdapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoez() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.tsd);
+            global::System.Data.SqlClient.SqlDataAdapter formatAdapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoez() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
                 global::System.Data.DataTable table = new global::System.Data.DataTable();
                 formatAdapter.Fill(table);
@@ -441,7 +441,7 @@ namespace EvviZo {
                 return "";
             }
             global::System.String format = "";
-            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoew() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.tsd);
+            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoew() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
                 global::System.Data.DataTable table = new global::System.Data.DataTable();
                 adapter.Fill(table);
@@ -476,7 +476,7 @@ namespace EvviZo {
         private global::System.String wus(global::System.Collections.Generic.List<global::System.Int32> ids) {
             global::System.Text.StringBuilder content = new global::System.Text.StringBuilder();
             global::System.String format = "";
-            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoeq() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.tsd);
+            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoeq() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
                 global::System.Data.DataTable table = new global::System.Data.DataTable();
                 adapter.Fill(table);
@@ -497,7 +497,7 @@ namespace EvviZo {
         
         private global::System.String wuh(global::System.Int32 bloodExamId, global::System.String format) {
             global::System.Data.DataTable exams = new global::System.Data.DataTable();
-            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + (string)global::g.kk.acfw() + Conversions.ToString(bloodExamId) + (string)global::g.kk.yqa(), global::w.ac.Q);
+            global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + (string)global::g.kk.acfw() + Conversions.ToString(bloodExamId) + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1);
             try {
                 adapter.Fill(exams);
             }

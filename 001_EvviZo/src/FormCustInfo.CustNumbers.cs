@@ -31,7 +31,7 @@ namespace EvviZo
             {
                 foreach (w.PetRecord pet in pets)
                 {
-                    using (var adapter = new SqlDataAdapter((string)global::g.kk.ambv() + global::w.ac.TBL_IMAGES + (string)global::g.kk.ypz() + Conversions.ToString(pet.w), global::w.ac.Q))
+                    using (var adapter = new SqlDataAdapter((string)global::g.kk.ambv() + global::w.ac.TBL_IMAGES + (string)global::g.kk.ypz() + Conversions.ToString(pet.w), global::w.ac.ConnectionString1))
                     {
                         var images = new DataTable();
                         adapter.Fill(images);
@@ -48,7 +48,7 @@ namespace EvviZo
             }
 
             bool result;
-            using (var connection = new SqlConnection(global::w.ac.Q))
+            using (var connection = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 SqlCommand command = connection.CreateCommand();
                 connection.Open();
@@ -196,7 +196,7 @@ namespace EvviZo
             try
             {
                 var table = new DataTable();
-                using (var connection = new SqlConnection(global::w.ac.Q))
+                using (var connection = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     connection.Open();
                     SqlCommand command = connection.CreateCommand();
@@ -231,7 +231,7 @@ namespace EvviZo
             string kind = Conversions.ToString(1);
             try
             {
-                var adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA, global::w.ac.Q);
+                var adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA, global::w.ac.ConnectionString1);
                 var dataSet = new DataSet();
                 adapter.Fill(dataSet, global::w.ac.TBL_CUSTDATA);
                 var table = dataSet.Tables[global::w.ac.TBL_CUSTDATA];
@@ -255,7 +255,7 @@ namespace EvviZo
         {
             try
             {
-                var adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA, global::w.ac.Q);
+                var adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA, global::w.ac.ConnectionString1);
                 DataTable table = new DataTable();
                 adapter.Fill(table);
                 var builder = new SqlCommandBuilder(adapter);

@@ -26,7 +26,7 @@ namespace EvviZo
                 // id stays null and is joined as nothing.
                 string escapedCustId = custId == null ? null : custId.Replace("'", "''");
                 string selectCmd = (string)kk.ypv() + ac.TBL_CUSTDATA + (string)kk.aaqe() + escapedCustId + (string)kk.ydw();
-                SqlDataAdapter dataAdapter = new SqlDataAdapter(selectCmd, ac.Q);
+                SqlDataAdapter dataAdapter = new SqlDataAdapter(selectCmd, ac.ConnectionString1);
                 DataTable dbDataTable = new DataTable();
                 dataAdapter.Fill(dbDataTable);
 
@@ -159,7 +159,7 @@ namespace EvviZo
                 // into the SQL text.
                 string escapedKey = faceImage.aao == null ? null : faceImage.aao.Replace("'", "''");
                 string selectCmd = (string)kk.ypv() + ac.TBL_FACEIMAGE + (string)kk.aate() + escapedKey + (string)kk.ydw();
-                SqlDataAdapter dataAdapter = new SqlDataAdapter(selectCmd, ac.Q);
+                SqlDataAdapter dataAdapter = new SqlDataAdapter(selectCmd, ac.ConnectionString1);
                 DataTable dbDataTable = new DataTable();
                 dataAdapter.Fill(dbDataTable);
                 // Only rows whose key matches again in the local filter are copied.
@@ -258,7 +258,7 @@ namespace EvviZo
             try
             {
                 string selectCmd = (string)kk.ambm() + ac.TBL_FACEIMAGE + (string)kk.ypz() + Conversions.ToString(masterId) + (string)kk.ambn();
-                SqlDataAdapter dataAdapter = new SqlDataAdapter(selectCmd, ac.Q);
+                SqlDataAdapter dataAdapter = new SqlDataAdapter(selectCmd, ac.ConnectionString1);
                 DataTable dbDataTable = new DataTable();
                 dataAdapter.Fill(dbDataTable);
 

@@ -22,7 +22,7 @@ namespace EvviZo
             string timestamp = now.ToString((string)kk.ydn());
             string imageText = this.GetImagePropertyText(image);
             DataTable existing = new DataTable();
-            SqlDataAdapter adapter = new SqlDataAdapter((string)kk.ypv() + global::w.ac.TBL_FACEIMAGE + (string)kk.ypz() + Conversions.ToString(this.nqu.w) + (string)kk.alva(), global::w.ac.Q);
+            SqlDataAdapter adapter = new SqlDataAdapter((string)kk.ypv() + global::w.ac.TBL_FACEIMAGE + (string)kk.ypz() + Conversions.ToString(this.nqu.w) + (string)kk.alva(), global::w.ac.ConnectionString1);
             try
             {
                 adapter.Fill(existing);
@@ -55,7 +55,7 @@ namespace EvviZo
                     sql.Append((string)kk.zfi() + EscapeSqlLiteral(imageText) + (string)kk.ydw());
                     sql.Append((string)kk.ytg());
                     sql.Append((string)kk.yyi());
-                    SqlConnection connection = new SqlConnection(global::w.ac.Q);
+                    SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
                     SqlCommand command;
                     global::w.FaceImage faceImage;
                     try
@@ -111,7 +111,7 @@ namespace EvviZo
                     sql.Append((string)kk.alvj() + EscapeSqlLiteral(imageText) + (string)kk.ydw());
                     sql.Append((string)kk.aluz() + Conversions.ToString(imageId));
                     sql.Append((string)kk.yqa());
-                    SqlConnection connection = new SqlConnection(global::w.ac.Q);
+                    SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
                     SqlCommand command;
                     try
                     {
@@ -296,7 +296,7 @@ namespace EvviZo
 			sql += (string)kk.altf();
 			try
 			{
-				SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.ConnectionString1);
 				DataTable table = new DataTable();
 				adapter.Fill(table);
 				if (table.Rows.Count > 0)
@@ -336,7 +336,7 @@ namespace EvviZo
 			sql.Append((string)kk.abzv());
 			sql.Append((string)kk.aaqe() + EscapeSqlLiteral(customerCode) + (string)kk.ydw());
 			sql.Append((string)kk.afpr());
-			SqlDataAdapter adapter = new SqlDataAdapter(sql.ToString(), global::w.ac.Q);
+			SqlDataAdapter adapter = new SqlDataAdapter(sql.ToString(), global::w.ac.ConnectionString1);
 			try
 			{
 				adapter.Fill(this.nre);
@@ -369,7 +369,7 @@ namespace EvviZo
 					detailSql.Append((string)kk.afpw() + Conversions.ToString(specId));
 					detailSql.Append((string)kk.afpx());
 					DataTable detailTable = new DataTable();
-					SqlDataAdapter detailAdapter = new SqlDataAdapter(detailSql.ToString(), global::w.ac.Q);
+					SqlDataAdapter detailAdapter = new SqlDataAdapter(detailSql.ToString(), global::w.ac.ConnectionString1);
 					try
 					{
 						detailAdapter.Fill(detailTable);
@@ -462,7 +462,7 @@ namespace EvviZo
 					}
 					try
 					{
-						SqlConnection connection = new SqlConnection(global::w.ac.Q);
+						SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
 						try
 						{
 							connection.Open();
@@ -510,7 +510,7 @@ namespace EvviZo
 		private bool wyk(int specId)
 		{
 			bool exists = false;
-			SqlConnection connection = new SqlConnection(global::w.ac.Q);
+			SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
 			try
 			{
 				SqlCommand command = new SqlCommand((string)kk.yxz() + global::w.ac.TBL_SPEC + (string)kk.yxq() + Conversions.ToString(specId) + (string)kk.yqa(), connection);

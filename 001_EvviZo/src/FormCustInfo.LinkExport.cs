@@ -62,7 +62,7 @@ namespace EvviZo
                 // Single quotes in the id are doubled because the id is concatenated into the SQL
                 // text; a null id is treated as empty.
                 string sql = (string)global::g.kk.ypv() + global::w.ac.TBL_CUSTDATA + (string)global::g.kk.aahi() + global::w.ac.TBL_PETDATA + (string)global::g.kk.aljn() + (as_cust_id ?? "").Replace("'", "''") + (string)global::g.kk.aapp();
-                var da_cust = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q);
+                var da_cust = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
 	            da_cust.Fill(dt_cust);
 	        } catch (Exception e) {
                 string message = (string)global::g.kk.aljo() + e.Message;
@@ -107,7 +107,7 @@ namespace EvviZo
 			            ls_select_z = ls_select_z + (string)global::g.kk.abcc();
 
 			            System.Data.DataTable dt_vaccine = new System.Data.DataTable();
-			            var da_vaccine = new System.Data.SqlClient.SqlDataAdapter(ls_select_z, global::w.ac.Q);
+			            var da_vaccine = new System.Data.SqlClient.SqlDataAdapter(ls_select_z, global::w.ac.ConnectionString1);
 			            da_vaccine.Fill(dt_vaccine);
 
 			            if (dt_vaccine.Rows.Count > 0) {
@@ -448,7 +448,7 @@ namespace EvviZo
 
 	            // データベースにアクセス
 
-	            using (var SQLCn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+	            using (var SQLCn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 	            {
                     SQLCn.Open();
                     var SQLCom = new System.Data.SqlClient.SqlCommand(sb.ToString(), SQLCn);

@@ -30,7 +30,7 @@ namespace EvviZo
             txt78.Append(g.kk.afcj() + DateAndTime.Now.ToString((string)g.kk.zfl()) + g.kk.ydw());
             txt78.Append(g.kk.zia() + Conversions.ToString(Conversions.ToInteger(row[(string)g.kk.zhz()])));
             txt78.Append(g.kk.yqa());
-            var sqlCoNG = new System.Data.SqlClient.SqlConnection(ac.Q);
+            var sqlCoNG = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1);
 
             try
             {
@@ -180,7 +180,7 @@ namespace EvviZo
 
             try
             {
-                using (var cn = new System.Data.SqlClient.SqlConnection(ac.Q))
+                using (var cn = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
                 {
 
                     cn.Open();
@@ -219,7 +219,7 @@ namespace EvviZo
 
             try
             {
-                using (var cn = new System.Data.SqlClient.SqlConnection(ac.Q))
+                using (var cn = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
                 {
 
                     cn.Open();
@@ -268,7 +268,7 @@ namespace EvviZo
 
                 commandText = g.kk.alrc() + ac.TBL_CUSTDATA + g.kk.alrf() + key.Replace("'", "''") + g.kk.alrg();
 
-                var adp = new System.Data.SqlClient.SqlDataAdapter(commandText, ac.Q);
+                var adp = new System.Data.SqlClient.SqlDataAdapter(commandText, ac.ConnectionString1);
                 var table = new DataTable();
                 adp.Fill(table);
 
@@ -304,7 +304,7 @@ namespace EvviZo
                 commandText = g.kk.alrc() + ac.TBL_CUSTDATA + g.kk.alrd() + key.Replace("'", "''") + g.kk.alre();
 
 
-                var adp = new System.Data.SqlClient.SqlDataAdapter(commandText, ac.Q);
+                var adp = new System.Data.SqlClient.SqlDataAdapter(commandText, ac.ConnectionString1);
                 var table = new DataTable();
                 adp.Fill(table);
 

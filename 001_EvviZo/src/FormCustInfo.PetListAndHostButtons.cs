@@ -36,7 +36,7 @@ namespace EvviZo
                 sb.Append((string)kk.agri());
                 sb.Append((string)kk.yqa());
                 DataTable dtnpd = new DataTable();
-                using (SqlConnection connection = new SqlConnection(ac.Q))
+                using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
                 {
                     connection.Open();
                     SqlCommand command = new SqlCommand(sb.ToString(), connection);

@@ -40,7 +40,7 @@ namespace EvviZo
 
             try
             {
-                ad = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_PETDATA, global::w.ac.Q);
+                ad = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_PETDATA, global::w.ac.ConnectionString1);
                 dt = new System.Data.DataTable();
                 ad.Fill(dt);
                 cb = new System.Data.SqlClient.SqlCommandBuilder(ad);
@@ -147,7 +147,7 @@ namespace EvviZo
             {
                 dt = new System.Data.DataTable();
 
-                cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     cn.Open();
@@ -202,7 +202,7 @@ namespace EvviZo
             {
                 dt = new System.Data.DataTable();
 
-                cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     cn.Open();
@@ -255,7 +255,7 @@ namespace EvviZo
                 str_sql = BuildPetUpdateSql(fe_cust_split);
 
                 // 動物情報内容の書き込みの際に、T-SQL が扱える形に、文字列をパラメータとして渡す。
-                cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     cn.Open();
@@ -292,7 +292,7 @@ namespace EvviZo
         {
             try
             {
-                System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     System.Data.SqlClient.SqlCommand cm = cn.CreateCommand();
@@ -398,7 +398,7 @@ namespace EvviZo
                         if (this.a(nqu, customer_id_split, is_split, customer_no_split))
                         {
                             // 現在顧客情報の更新
-                            System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                            System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                             try
                             {
                                 cn.Open();
@@ -480,7 +480,7 @@ namespace EvviZo
                     global::w.EtcFunction.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
                 }
 
-                System.Data.SqlClient.SqlConnection cn2 = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                System.Data.SqlClient.SqlConnection cn2 = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     System.Data.SqlClient.SqlCommand cm2 = cn2.CreateCommand();
@@ -541,7 +541,7 @@ namespace EvviZo
                 str_s[3] = (string)EscapeSqlLiteral(customerno);
                 str_s[4] = global::g.kk.ydw();
 
-                ad = new System.Data.SqlClient.SqlDataAdapter(string.Concat(str_s), global::w.ac.Q);
+                ad = new System.Data.SqlClient.SqlDataAdapter(string.Concat(str_s), global::w.ac.ConnectionString1);
                 dt = new System.Data.DataTable();
                 ad.Fill(dt);
                 functionReturnValue = Conversions.ToInteger(dt.Rows[0][global::g.kk.abrv()]);
@@ -577,7 +577,7 @@ namespace EvviZo
                 str_s[2] = global::g.kk.aate();
                 str_s[3] = (string)EscapeSqlLiteral(customerno);
                 str_s[4] = global::g.kk.ydw();
-                ad = new System.Data.SqlClient.SqlDataAdapter(string.Concat(str_s), global::w.ac.Q);
+                ad = new System.Data.SqlClient.SqlDataAdapter(string.Concat(str_s), global::w.ac.ConnectionString1);
                 dt = new System.Data.DataTable();
                 ad.Fill(dt);
                 functionReturnValue = Conversions.ToInteger(dt.Rows[0][global::g.kk.yha()]);
@@ -601,7 +601,7 @@ namespace EvviZo
         {
             bool functionReturnValue = false;
 
-            System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 System.Data.SqlClient.SqlCommand cm = new System.Data.SqlClient.SqlCommand(string.Concat(global::g.kk.alvq(), global::w.ac.TBL_CUSTDATA, global::g.kk.aaqf(), Conversions.ToString(fm_cust.w), global::g.kk.yqa()), cn);
@@ -640,7 +640,7 @@ namespace EvviZo
         {
             bool functionReturnValue = false;
 
-            System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+            System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 System.Data.SqlClient.SqlCommand cm = cn.CreateCommand();
@@ -685,7 +685,7 @@ namespace EvviZo
 
             try
             {
-                System.Data.SqlClient.SqlDataAdapter ad = new System.Data.SqlClient.SqlDataAdapter(str_s, global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter ad = new System.Data.SqlClient.SqlDataAdapter(str_s, global::w.ac.ConnectionString1);
                 System.Data.DataTable dt = new System.Data.DataTable();
                 ad.Fill(dt);
 
@@ -800,7 +800,7 @@ namespace EvviZo
             // 最大の画像コントロール番号
             System.Data.DataTable dt = new System.Data.DataTable();
             {
-                System.Data.SqlClient.SqlDataAdapter ad = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_FACEIMAGE + global::g.kk.ypz() + Conversions.ToString(nqu.w) + global::g.kk.alva(), global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter ad = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_FACEIMAGE + global::g.kk.ypz() + Conversions.ToString(nqu.w) + global::g.kk.alva(), global::w.ac.ConnectionString1);
                 try
                 {
                     ad.Fill(dt);
@@ -852,7 +852,7 @@ namespace EvviZo
                 sb.Append(global::g.kk.ytg());
                 sb.Append(global::g.kk.yyi());
 
-                System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 int int_No;
                 w.FaceImage fe_face;
                 try

@@ -20,7 +20,7 @@ namespace EvviZo
             // Only the first row is used. If no rows are returned, a message is shown and nothing
             // is printed.
             DataTable srcDataTable = new DataTable();
-            using (SqlDataAdapter dAdapter = new SqlDataAdapter((string)g.kk.ypv() + w.ac.wW + (string)g.kk.yqa(), w.ac.tsd))
+            using (SqlDataAdapter dAdapter = new SqlDataAdapter((string)g.kk.ypv() + w.ac.wW + (string)g.kk.yqa(), w.ac.ConnectionString2))
             {
                 dAdapter.Fill(srcDataTable);
             }

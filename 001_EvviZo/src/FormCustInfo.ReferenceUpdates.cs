@@ -105,7 +105,7 @@ namespace EvviZo
 				sql = (string) global::g.kk.zej()  + global::w.ac.TBL_PETDATA;
 				sql = sql + ((string) global::g.kk.aarr())  + ((string) global::g.kk.zgb())  + ((string) global::g.kk.zge())  + ((string) global::g.kk.zgf())  + ((string) global::g.kk.aars())  + ((string) global::g.kk.zgg())  + ((string) global::g.kk.zfh());
 				sql = sql + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(id) + ((string) global::g.kk.zfi())  + EscapeSqlText(code) + ((string) global::g.kk.ydw())  + ((string) global::g.kk.zfi())  + EscapeSqlText(name) + ((string) global::g.kk.ydw())  + ((string) global::g.kk.zhq())  + ((string) global::g.kk.zhq())  + ((string) global::g.kk.zhq())  + ((string) global::g.kk.ytg());
-				connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try {
 					connection.Open();
 					command = connection.CreateCommand();
@@ -158,7 +158,7 @@ namespace EvviZo
 		private void UpdateCustomerReferences(w.CustomerRecord customer)
 		{
 			try {
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try {
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					connection.Open();
@@ -207,7 +207,7 @@ namespace EvviZo
 		private void UpdatePetReferences(w.PetRecord pet)
 		{
 			try {
-				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+				System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 				try {
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					connection.Open();

@@ -2120,7 +2120,7 @@ namespace EvviZo
 			nrh = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + "@cust_id" + (string)global::g.kk.yqa(), global::w.ac.Q))
+				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + "@cust_id" + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1))
 				{
 					adapter.SelectCommand.Parameters.AddWithValue("@cust_id", nqt.w);
 					adapter.Fill(nrh);
@@ -2305,7 +2305,7 @@ namespace EvviZo
 		// 顧客の最新状態の確認：データベースの行が表示したときから変わっていなければ true
 		private bool CheckCustsIfNotExistsDB(w.CustomerRecord cs)
 		{
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand command = connection.CreateCommand();
 				command.CommandText = "SELECT " + global::g.kk.aatn() + " FROM " + global::w.ac.TBL_CUSTDATA + " WHERE " + global::g.kk.aauf() + " = @mf";
@@ -2383,7 +2383,7 @@ namespace EvviZo
 		// 顧客一覧の件数
 		private void RefreshCustList()
 		{
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
 				SqlCommand command = connection.CreateCommand();
@@ -2450,7 +2450,7 @@ namespace EvviZo
 		// ペットがこの顧客のものか（データベースで）
 		private bool a(int petId, int customerId)
 		{
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand command = connection.CreateCommand();
 				command.CommandText = "SELECT COUNT(*) FROM " + global::w.ac.TBL_PETDATA + " WHERE " + global::g.kk.yha() + " = @pet AND " + global::g.kk.abrv() + " = @cust";
@@ -2673,7 +2673,7 @@ namespace EvviZo
 				current = 0;
 			}
 			object found;
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand command = new SqlCommand(sql, connection);
 				command.Parameters.AddWithValue("@no", current);
@@ -2845,7 +2845,7 @@ namespace EvviZo
 			}
 			int index = Math.Max(0, Math.Min(nqu.abe.Count - 1, (int)FaceImagePanel.Tag));
 			w.FaceImage image = nqu.abe[index];
-			using (SqlConnection connection = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand command = new SqlCommand("DELETE FROM " + global::w.ac.TBL_FACEIMAGE + " WHERE " + global::g.kk.aaqq() + " = @id", connection);
 				command.Parameters.AddWithValue("@id", image.a);

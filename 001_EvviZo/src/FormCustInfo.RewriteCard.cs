@@ -30,7 +30,7 @@ namespace EvviZo
             {
                 try
                 {
-                    connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                    connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                     try
                     {
                         connection.Open();
@@ -261,7 +261,7 @@ namespace EvviZo
                     pets = new System.Data.DataTable();
                     sqlParts = new string[] { (string)global::g.kk.aeay(), global::w.ac.TBL_PETDATA, (string)global::g.kk.aaqe(), Strings.Replace(customer.aan, "'", "''"), (string)global::g.kk.aatj() };
                     sql = string.Concat(sqlParts);
-                    adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q);
+                    adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
                     try
                     {
                         adapter.Fill(pets);
@@ -346,7 +346,7 @@ namespace EvviZo
                 sql.Append(global::g.kk.abbv() + DateAndTime.Today.ToString((string)global::g.kk.ydn()) + global::g.kk.ydw());
                 sql.Append((string)global::g.kk.abbx());
                 reserves = new System.Data.DataTable();
-                adapter = new System.Data.SqlClient.SqlDataAdapter(sql.ToString(), global::w.ac.Q);
+                adapter = new System.Data.SqlClient.SqlDataAdapter(sql.ToString(), global::w.ac.ConnectionString1);
                 try
                 {
                     adapter.Fill(reserves);

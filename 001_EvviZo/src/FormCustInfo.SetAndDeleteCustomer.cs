@@ -88,7 +88,7 @@ namespace EvviZo
 			try
 			{
 				{
-					var withBlock = new System.Data.SqlClient.SqlConnection(w.ac.Q);
+					var withBlock = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1);
                     try
                     {
                         withBlock.Open();

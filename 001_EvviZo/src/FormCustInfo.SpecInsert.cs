@@ -90,7 +90,7 @@ namespace EvviZo
             {
                 bool locked = false;
                 string lockUser = "";
-                using (var connection = new SqlConnection(global::w.ac.Q))
+                using (var connection = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     connection.Open();
                     var command = connection.CreateCommand();

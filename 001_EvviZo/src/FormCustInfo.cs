@@ -185,7 +185,7 @@ namespace EvviZo
 				try
 				{
 					DataTable dataTable = new DataTable();
-					SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+					SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 					checked
 					{
 						try
@@ -393,7 +393,7 @@ namespace EvviZo
 				try
 				{
 					string text = MakeCmdUpdateCustsInfo(ds);
-					SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+					SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
 						sqlConnection.Open();
@@ -426,7 +426,7 @@ namespace EvviZo
 			text = text + " AND " + global::w.ac.TBL_CUSTDATA + "." + global::g.kk.wy() + " = @mf";
 			try
 			{
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				checked
 				{
 					try
@@ -455,7 +455,7 @@ namespace EvviZo
 
 		private void UpdateSpecTable(w.CustomerRecord cs)
 		{
-			SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+			SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 			try
 			{
 				SqlCommand sqlCommand = sqlConnection.CreateCommand();
@@ -544,7 +544,7 @@ namespace EvviZo
 		private List<int> db_Monitored(int p_pet_no)
 		{
 			List<int> list = new List<int>();
-			SqlDataAdapter selectCommand = new SqlDataAdapter(string.Format("SELECT * FROM [{0}] WHERE " + global::g.kk.xtk() + " = '1' AND " + global::g.kk.xua() + " = '{1}'", global::w.ac.TBL_PETDATA, p_pet_no), global::w.ac.Q);
+			SqlDataAdapter selectCommand = new SqlDataAdapter(string.Format("SELECT * FROM [{0}] WHERE " + global::g.kk.xtk() + " = '1' AND " + global::g.kk.xua() + " = '{1}'", global::w.ac.TBL_PETDATA, p_pet_no), global::w.ac.ConnectionString1);
 			try
 			{
 				DataTable dataTable = new DataTable();
@@ -579,7 +579,7 @@ namespace EvviZo
 			bool result;
 			if (global::w.ag.IsUseVitaCR_VFile())
 			{
-				SqlConnection sqlConnection = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					sqlConnection.Open();
@@ -637,7 +637,7 @@ namespace EvviZo
 			string s = text2 + string.Format((string)global::g.kk.amcr(), global::w.ac.TBL_CUSTDATA, cs.w, cs.mf, text);
 			try
 			{
-				SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.Q);
+				SqlConnection sqlConnection2 = new SqlConnection(global::w.ac.ConnectionString1);
 				try
 				{
 					sqlConnection2.Open();

@@ -538,7 +538,7 @@ namespace EvviZo
 		{
 			decimal balance = default(decimal);
 			// salesNo is joined directly into the SQL text, so it must stay an int.
-			using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + nqt.w + (string)global::g.kk.almm() + salesNo + (string)global::g.kk.yqa(), global::w.ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + nqt.w + (string)global::g.kk.almm() + salesNo + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1))
 			{
 				DataTable table;
 				IEnumerator rowEnumerator = null;

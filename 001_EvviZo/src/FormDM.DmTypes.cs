@@ -212,7 +212,7 @@ namespace EvviZo
 
         private void bk()
         {
-            using (SqlDataAdapter sqlDataAdapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_DM + " ORDER BY DMNO, FLAG DESC", ac.Q))
+            using (SqlDataAdapter sqlDataAdapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_DM + " ORDER BY DMNO, FLAG DESC", ac.ConnectionString1))
             {
                 DataTable dt = new DataTable();
                 sqlDataAdapter.Fill(dt);
@@ -321,7 +321,7 @@ namespace EvviZo
             strQuery[2] = " WHERE CUSTNO=";
             strQuery[3] = Conversions.ToString(custNo);
             strQuery[4] = " ORDER BY ISSDATE DESC";
-            using (SqlDataAdapter s = new SqlDataAdapter(string.Concat(strQuery), ac.Q))
+            using (SqlDataAdapter s = new SqlDataAdapter(string.Concat(strQuery), ac.ConnectionString1))
             {
                 s.Fill(dt);
             }

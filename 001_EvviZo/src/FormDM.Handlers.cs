@@ -303,7 +303,7 @@ namespace EvviZo
 			DataTable targets = new DataTable();
 			string sql = "SELECT * FROM " + ac.TBL_CUSTDATA;
 			string restriction = xbl(otq);
-			using (SqlDataAdapter adapter = new SqlDataAdapter(string.IsNullOrEmpty(restriction) ? sql : sql + " WHERE " + restriction, ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter(string.IsNullOrEmpty(restriction) ? sql : sql + " WHERE " + restriction, ac.ConnectionString1))
 			{
 				adapter.Fill(targets);
 			}
@@ -575,7 +575,7 @@ namespace EvviZo
 		// 登録: the list replaces the one saved under the DM's type (DM 1-5 under the title given).
 		private void RegistList(DmType type)
 		{
-			using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_DM + " WHERE SETNAMECD = " + (int)type, ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_DM + " WHERE SETNAMECD = " + (int)type, ac.ConnectionString1))
 			using (SqlCommandBuilder builder = new SqlCommandBuilder(adapter))
 			{
 				DataTable saved = new DataTable();

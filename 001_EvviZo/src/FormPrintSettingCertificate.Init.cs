@@ -1680,7 +1680,7 @@ namespace EvviZo
 		private DataTable ListComments(ComboBox box, string sql, string name_column)
 		{
 			DataTable comments = new DataTable();
-			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.tsd))
+			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString2))
 			{
 				adapter.Fill(comments);
 			}

@@ -336,7 +336,7 @@ namespace EvviZo
             try
             {
                 int threadId = Conversions.ToInteger(m_sel_rows[0][(string)g.kk.ahax()]);
-                using (var cn = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                using (var cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                 {
                     cn.Open();
                     var cmd = cn.CreateCommand();

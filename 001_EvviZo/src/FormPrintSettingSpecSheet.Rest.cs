@@ -48,7 +48,7 @@ namespace EvviZo
 
 			internal static string PKarte7MainDB
 			{
-				get { return global::w.ac.Q; }
+				get { return global::w.ac.ConnectionString1; }
 			}
 		}
 

@@ -40,7 +40,7 @@ namespace EvviZo
 		{
 			DataTable all = new DataTable();
 			string workStr = ((string)global::g.kk.ypv()) + global::w.ac.TBL_VISITOR;
-			using (SqlDataAdapter adapter = new SqlDataAdapter(workStr, global::w.ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter(workStr, global::w.ac.ConnectionString1))
 			{
 				try {
 					adapter.Fill(all);

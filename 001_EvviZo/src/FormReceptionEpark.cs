@@ -446,7 +446,7 @@ namespace EvviZo
 		{
 			try {
 				pet_text = global::w.EtcFunction.GetLeftBString(pet_text, 50);
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR;
@@ -470,7 +470,7 @@ namespace EvviZo
 			workStr = workStr + ((string)global::g.kk.aaqh());
 			workStr = workStr + DateAndTime.Today.ToString(((string)global::g.kk.ydn()));
 			workStr = workStr + ((string)global::g.kk.agsf());
-			SqlDataAdapter SQL = new SqlDataAdapter(workStr, global::w.ac.Q);
+			SqlDataAdapter SQL = new SqlDataAdapter(workStr, global::w.ac.ConnectionString1);
 			DataTable tmpDataTable = new DataTable();
 			SQL.Fill(tmpDataTable);
 			if (tmpDataTable.Rows.Count > 0) {
@@ -496,7 +496,7 @@ namespace EvviZo
 		private bool ExistsPetKarteNo(string karte_no)
 		{
 			bool ret = false;
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				try
 				{
@@ -544,7 +544,7 @@ namespace EvviZo
 		private void ChangeVisitorStatusById(int visitor_id, VisitorStatus status)
 		{
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR;
@@ -650,7 +650,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.zfi()) + SqlText(hosp.a) + ((string)global::g.kk.ydw());
 			SQL = SQL + ((string)global::g.kk.ytg());
 
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				con.Open();
 				SqlCommand com = con.CreateCommand();
@@ -769,7 +769,7 @@ namespace EvviZo
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
-					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q))
+					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1))
 					{
 						adapter.Fill(tbl);
 					}
@@ -785,7 +785,7 @@ namespace EvviZo
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
-					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q))
+					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1))
 					{
 						adapter.Fill(tbl);
 					}
@@ -802,7 +802,7 @@ namespace EvviZo
 		private bool RegisterNewCustomer(string cust_no, string cust_name_family, string cust_name_first, List<string> pet_name_list)
 		{
 			bool ret = false;
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand com = con.CreateCommand();
 				con.Open();
@@ -907,7 +907,7 @@ namespace EvviZo
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqf()) + Conversions.ToString(Conversions.ToInteger(dlg.customer_id)) + ((string)global::g.kk.yqa());
-					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q))
+					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1))
 					{
 						adapter.Fill(tbl);
 					}
@@ -923,7 +923,7 @@ namespace EvviZo
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
-					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q))
+					using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1))
 					{
 						adapter.Fill(tbl);
 					}
@@ -942,7 +942,7 @@ namespace EvviZo
 			bool ret = false;
 			string cust_name = "";
 			string tel = "";
-			using (SqlDataAdapter adapter = new SqlDataAdapter(((string)global::g.kk.ypv()) + global::w.ac.TBL_CUSTDATA + ((string)global::g.kk.aaqf()) + Conversions.ToString(customer_id), global::w.ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter(((string)global::g.kk.ypv()) + global::w.ac.TBL_CUSTDATA + ((string)global::g.kk.aaqf()) + Conversions.ToString(customer_id), global::w.ac.ConnectionString1))
 			{
 				DataTable tbl = new DataTable();
 				adapter.Fill(tbl);
@@ -950,7 +950,7 @@ namespace EvviZo
 				tel = !Information.IsDBNull(tbl.Rows[0][(string)global::g.kk.aauk()]) ? Conversions.ToString(tbl.Rows[0][(string)global::g.kk.aauk()]) : "";
 			}
 
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand com = con.CreateCommand();
 				con.Open();
@@ -1002,7 +1002,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.aaqf()) + Conversions.ToString(customer_id);
 			SQL = SQL + ((string)global::g.kk.abmh());
 			SQL = SQL + ((string)global::g.kk.agri());
-			using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q))
+			using (SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1))
 			{
 				try {
 					adapter.Fill(tbl);
@@ -1158,7 +1158,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.agnw()) + Conversions.ToString(id);
 			SQL = SQL + ((string)global::g.kk.afqa());
 			try {
-				SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1);
 				DataTable tbl = new DataTable();
 				adapter.Fill(tbl);
 				if (tbl.Rows.Count > 0) {
@@ -1178,7 +1178,7 @@ namespace EvviZo
 		private void SetVisitorExamStart(int visitor_id, string value)
 		{
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR;
@@ -1197,7 +1197,7 @@ namespace EvviZo
 		private void SetVisitorTimeA(int visitor_id, string value)
 		{
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR + ((string)global::g.kk.agrf()) + SqlText(value) + ((string)global::g.kk.agrd()) + Conversions.ToString(visitor_id);
@@ -1213,7 +1213,7 @@ namespace EvviZo
 		private void SetVisitorTimeB(int visitor_id, string value)
 		{
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR + ((string)global::g.kk.agre()) + SqlText(value) + ((string)global::g.kk.agrd()) + Conversions.ToString(visitor_id);
@@ -1229,7 +1229,7 @@ namespace EvviZo
 		private void SetVisitorTimeC(int visitor_id, string value)
 		{
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR + ((string)global::g.kk.agrc()) + SqlText(value) + ((string)global::g.kk.agrd()) + Conversions.ToString(visitor_id);
@@ -1358,7 +1358,7 @@ namespace EvviZo
 			}
 			string SQL = ((string)global::g.kk.ypv()) + global::w.ac.TBL_CUSTDATA + ((string)global::g.kk.aahi()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.agqx());
 			SQL = SQL + ((string)global::g.kk.ypz()) + Conversions.ToString(pet_id);
-			SqlDataAdapter SQLAdapter = new SqlDataAdapter(SQL, global::w.ac.Q);
+			SqlDataAdapter SQLAdapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1);
 			DataTable Tbl_Retrieved1 = new DataTable();
 			SQLAdapter.Fill(Tbl_Retrieved1);
 			if (Tbl_Retrieved1.Rows.Count == 0) {
@@ -1399,7 +1399,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.zfi()) + DateAndTime.Now.ToString(((string)global::g.kk.agir())) + ((string)global::g.kk.ydw());
 			SQL = SQL + ((string)global::g.kk.ytg());
 
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand com = con.CreateCommand();
 				try {
@@ -1460,7 +1460,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.zfi()) + DateAndTime.Now.ToString((string)global::g.kk.agir()) + ((string)global::g.kk.ydw());
 			SQL = SQL + ((string)global::g.kk.ytg());
 
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				con.Open();
 				SqlCommand com = con.CreateCommand();
@@ -1500,7 +1500,7 @@ namespace EvviZo
 
 			//** ステータスを変更
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_VISITOR + ((string)global::g.kk.agqt()) + Conversions.ToString((int)status);
@@ -1541,7 +1541,7 @@ namespace EvviZo
 			m_vTblHospListFilter = new DataTable();
 
 			string workStr = ((string)global::g.kk.ypv()) + global::w.ac.TBL_HOSP + ((string)global::g.kk.agqr());
-			using (SqlDataAdapter SQL = new SqlDataAdapter(workStr, global::w.ac.Q))
+			using (SqlDataAdapter SQL = new SqlDataAdapter(workStr, global::w.ac.ConnectionString1))
 			{
 				try {
 					SQL.Fill(m_vTblHospList);
@@ -1627,7 +1627,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.zfi()) + DateAndTime.Now.ToString((string)global::g.kk.agir()) + ((string)global::g.kk.ydw());
 			SQL = SQL + ((string)global::g.kk.ytg());
 
-			using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				con.Open();
 				SqlCommand com = con.CreateCommand();
@@ -1680,7 +1680,7 @@ namespace EvviZo
 		{
 			bool ret = false;
 			try {
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_HOSP;
@@ -1725,7 +1725,7 @@ namespace EvviZo
 			SQL = SQL + ((string)global::g.kk.you()) + global::w.ac.TBL_CUSTDATA + ((string)global::g.kk.aejx());
 			SQL = SQL + ((string)global::g.kk.agpn());
 			SQL = SQL + ((string)global::g.kk.agpo()) + Conversions.ToString(pet_id);
-			SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.Q);
+			SqlDataAdapter adapter = new SqlDataAdapter(SQL, global::w.ac.ConnectionString1);
 			DataTable tbl = new DataTable();
 			adapter.Fill(tbl);
 			if (tbl.Rows.Count == 0) {
@@ -1775,7 +1775,7 @@ namespace EvviZo
 			System.Windows.Forms.DialogResult result = System.Windows.Forms.MessageBox.Show(((string)global::g.kk.ype()) + pet_name + ((string)global::g.kk.agpi()), ((string)global::g.kk.agpj()), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information);
 			if (result == System.Windows.Forms.DialogResult.Yes) {
 				try {
-					using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+					using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 					{
 						con.Open();
 						string SQL = ((string)global::g.kk.yyj()) + global::w.ac.TBL_HOSP;
@@ -2255,7 +2255,7 @@ namespace EvviZo
 			int pet_id = -1;
 			try
 			{
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					DataTable tbl = new DataTable();
@@ -2289,7 +2289,7 @@ namespace EvviZo
 			}
 			try
 			{
-				using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+				using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
 				{
 					con.Open();
 					SqlCommand com = con.CreateCommand();

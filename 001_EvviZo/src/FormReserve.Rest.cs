@@ -60,7 +60,7 @@ namespace EvviZo
             dt_reserve = new DataTable();
             try
             {
-                using (SqlDataAdapter adapter = new SqlDataAdapter(global::w.ac.szCommon4SQLAdapter_s + global::w.ac.TBL_RESERVE + global::w.ac.szOrder4SQLAdapter_ID, global::w.ac.Q))
+                using (SqlDataAdapter adapter = new SqlDataAdapter(global::w.ac.szCommon4SQLAdapter_s + global::w.ac.TBL_RESERVE + global::w.ac.szOrder4SQLAdapter_ID, global::w.ac.ConnectionString1))
                 {
                     adapter.Fill(dt_reserve);
                 }
@@ -106,7 +106,7 @@ namespace EvviZo
             }
             try
             {
-                using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_TODO + " WHERE TODO_DATE = @TODO_DATE", global::w.ac.Q))
+                using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_TODO + " WHERE TODO_DATE = @TODO_DATE", global::w.ac.ConnectionString1))
                 {
                     adapter.SelectCommand.Parameters.AddWithValue("@TODO_DATE", d.ToString("yyyy/MM/dd"));
                     DataTable table = new DataTable();
@@ -137,7 +137,7 @@ namespace EvviZo
             }
             try
             {
-                using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+                using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     con.Open();
                     SqlCommand command = con.CreateCommand();
@@ -186,7 +186,7 @@ namespace EvviZo
             }
             try
             {
-                using (SqlConnection con = new SqlConnection(global::w.ac.Q))
+                using (SqlConnection con = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     con.Open();
                     SqlCommand command = con.CreateCommand();

@@ -101,7 +101,7 @@ namespace EvviZo
             pP3R_DeleteTODO_WhoWhat(pReserveID.ToString());
             pP3R_DeleteTODO_BetweenDate(cmd_ptname);
 
-            SqlConnection Con = new SqlConnection(global::w.ac.Q);
+            SqlConnection Con = new SqlConnection(global::w.ac.ConnectionString1);
             string sqlStr;
             SqlCommand Command;
             try
@@ -142,7 +142,7 @@ namespace EvviZo
             string rsv_ptid = "";
             // 予約レコードを検索するSQL文
             DataTable OraDyna_reserve = new DataTable();
-            SqlDataAdapter OraDA_reserve = new SqlDataAdapter(global::w.ac.szCommon4SQLAdapter_s + global::w.ac.TBL_RESERVE + " WHERE " + "RESERVE_ID = @RESERVE_ID" + global::w.ac.szOrder4SQLAdapter_ID, global::w.ac.Q);
+            SqlDataAdapter OraDA_reserve = new SqlDataAdapter(global::w.ac.szCommon4SQLAdapter_s + global::w.ac.TBL_RESERVE + " WHERE " + "RESERVE_ID = @RESERVE_ID" + global::w.ac.szOrder4SQLAdapter_ID, global::w.ac.ConnectionString1);
             OraDA_reserve.SelectCommand.Parameters.AddWithValue("@RESERVE_ID", pReserveID);
 
             try
@@ -179,7 +179,7 @@ namespace EvviZo
             }
 
             // TODOを更新
-            SqlConnection Con = new SqlConnection(global::w.ac.Q);
+            SqlConnection Con = new SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 SqlCommand Command = Con.CreateCommand();
@@ -219,7 +219,7 @@ namespace EvviZo
             if (CustID == "") return;
             // 予約レコードを検索するSQL文
             DataTable OraDyna_reserve = new DataTable();
-            SqlDataAdapter OraDA_reserve = new SqlDataAdapter(global::w.ac.szCommon4SQLAdapter_s + global::w.ac.TBL_RESERVE + " WHERE " + "RESERVE_ID = @RESERVE_ID" + global::w.ac.szOrder4SQLAdapter_ID, global::w.ac.Q);
+            SqlDataAdapter OraDA_reserve = new SqlDataAdapter(global::w.ac.szCommon4SQLAdapter_s + global::w.ac.TBL_RESERVE + " WHERE " + "RESERVE_ID = @RESERVE_ID" + global::w.ac.szOrder4SQLAdapter_ID, global::w.ac.ConnectionString1);
             // The same leading part is matched against RESERVE_ID when looking up the pet, and
             // against CUST_ID when updating the owner.
             OraDA_reserve.SelectCommand.Parameters.AddWithValue("@RESERVE_ID", CustID);
@@ -251,7 +251,7 @@ namespace EvviZo
             }
 
             // 飼い主データを更新
-            SqlConnection Con = new SqlConnection(global::w.ac.Q);
+            SqlConnection Con = new SqlConnection(global::w.ac.ConnectionString1);
             try
             {
                 SqlCommand Command = Con.CreateCommand();

@@ -437,7 +437,7 @@ namespace EvviZo {
             sql = sql + (string)global::g.kk.zhx();
             sql = sql + (string)global::g.kk.aegg();
 
-            using (SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.Q)) {
+            using (SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.ConnectionString1)) {
                 adapter.Fill(tbl);
             }
 

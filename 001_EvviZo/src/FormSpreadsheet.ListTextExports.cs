@@ -27,7 +27,7 @@ namespace EvviZo
             sql.Append((string)global::g.kk.aeif());
             sql.Append((string)global::g.kk.yqa());
 
-            var adapter = new SqlDataAdapter(sql.ToString(), w.ac.Q);
+            var adapter = new SqlDataAdapter(sql.ToString(), w.ac.ConnectionString1);
 
             try
             {
@@ -353,7 +353,7 @@ namespace EvviZo
                     + (string)global::g.kk.zhx()
                     + (string)global::g.kk.aegg();
 
-                var adapter = new SqlDataAdapter(sql, w.ac.Q);
+                var adapter = new SqlDataAdapter(sql, w.ac.ConnectionString1);
 
                 try
                 {

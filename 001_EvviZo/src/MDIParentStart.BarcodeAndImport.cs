@@ -32,7 +32,7 @@ namespace EvviZo
                 // メモリ上検索 Customer情報
                 rli = new DataTable();
                 string query = "SELECT * FROM " + global::w.ac.TBL_CUSTDATA + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ";
-                System.Data.SqlClient.SqlDataAdapter customerAdapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter customerAdapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.ConnectionString1);
                 try
                 {
                     customerAdapter.Fill(rli);
@@ -159,7 +159,7 @@ namespace EvviZo
                     // 登録手順ＣＤのペットID取得
                     int petId = Conversions.ToInteger(customerRows[0]["I_PET_ID"]);
                     DataTable petTable = new DataTable();
-                    System.Data.SqlClient.SqlDataAdapter petAdapter = new System.Data.SqlClient.SqlDataAdapter(string.Format("SELECT * FROM {1} " + Constants.vbCrLf + "WHERE (I_PET_ID = {2}) AND (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_DATETIME DESC ", global::w.ac.TBL_CUSTDATA, global::w.ac.TBL_PETDATA, petId), global::w.ac.Q);
+                    System.Data.SqlClient.SqlDataAdapter petAdapter = new System.Data.SqlClient.SqlDataAdapter(string.Format("SELECT * FROM {1} " + Constants.vbCrLf + "WHERE (I_PET_ID = {2}) AND (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_DATETIME DESC ", global::w.ac.TBL_CUSTDATA, global::w.ac.TBL_PETDATA, petId), global::w.ac.ConnectionString1);
                     try
                     {
                         petAdapter.Fill(petTable);
@@ -186,7 +186,7 @@ namespace EvviZo
                         petTable = new DataTable();
                         try
                         {
-                            var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                            var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                             try
                             {
                                 connection.Open();
@@ -287,7 +287,7 @@ namespace EvviZo
 
                 // メモリ上検索
                 rlj = new DataTable();
-                System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_FRIEND + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ", global::w.ac.Q);
+                System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_FRIEND + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ", global::w.ac.ConnectionString1);
                 try
                 {
                     adapter.Fill(rlj);
@@ -426,7 +426,7 @@ namespace EvviZo
             string sql = xdp();
             if (Operators.CompareString(sql, "", false) != 0)
             {
-                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     connection.Open();
@@ -524,7 +524,7 @@ namespace EvviZo
         {
             try
             {
-                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     connection.Open();
@@ -572,7 +572,7 @@ namespace EvviZo
             }
             try
             {
-                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q);
+                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                 try
                 {
                     connection.Open();

@@ -27,7 +27,7 @@ namespace EvviZo
 			var sb = new StringBuilder();
 
 			DataTable dt = new DataTable();
-			using (var adps = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_CALLHISTORY, global::w.ac.Q))
+			using (var adps = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_CALLHISTORY, global::w.ac.ConnectionString1))
 			{
 				adps.Fill(dt);
 			}

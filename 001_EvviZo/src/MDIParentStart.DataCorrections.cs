@@ -28,7 +28,7 @@ namespace EvviZo {
 
             try {
 
-                using (SqlConnection cn = new SqlConnection(global::w.ac.Q)) {
+                using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1)) {
                     cn.Open();
                     SqlCommand cm = cn.CreateCommand();
 
@@ -141,7 +141,7 @@ namespace EvviZo {
             try
             {
 
-                using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
+                using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString2))
                 {
                     cn.Open();
                     SqlCommand cm1 = cn.CreateCommand();
@@ -198,7 +198,7 @@ namespace EvviZo {
             bool sameN = false;
             bool regis = false;
 
-            using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+            using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 SqlCommand cm2 = cn.CreateCommand();
                 cn.Open();
@@ -268,7 +268,7 @@ namespace EvviZo {
             {
                 try
                 {
-                    using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                    using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         cn.Open();
                         SqlCommand cm = cn.CreateCommand();
@@ -336,7 +336,7 @@ namespace EvviZo {
                 // the next call skips the work.
                 if (!sameN)
                 {
-                    using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                    using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -356,7 +356,7 @@ namespace EvviZo {
                 }
                 else if (!regis)
                 {
-                    using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                    using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -388,7 +388,7 @@ namespace EvviZo {
             bool sameN = false;
             bool regis = false;
 
-            using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+            using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
             {
                 try
                 {
@@ -449,7 +449,7 @@ namespace EvviZo {
                 List<Int32> eIDs1 = new List<Int32>();
                 try
                 {
-                    using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                    using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         cn.Open();
                         SqlCommand cm = cn.CreateCommand();
@@ -479,7 +479,7 @@ namespace EvviZo {
                         DataTable dt = new DataTable();
 
                         StringBuilder sb = new StringBuilder();
-                        using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                        using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                         {
                             cn.Open();
                             SqlCommand cm = cn.CreateCommand();
@@ -523,7 +523,7 @@ namespace EvviZo {
 
                             if (sb_u.Length> 0 )
                             {
-                                using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                                using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                                 {
                                     cn.Open();
                                     SqlCommand cm = cn.CreateCommand();
@@ -550,7 +550,7 @@ namespace EvviZo {
                 {
                     try
                     {
-                        using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                        using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                         {
                             SqlCommand cm = cn.CreateCommand();
                             cn.Open();
@@ -566,7 +566,7 @@ namespace EvviZo {
                 {
                     try
                     {
-                        using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+                        using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
                         {
                             SqlCommand cm = cn.CreateCommand();
                             cn.Open();

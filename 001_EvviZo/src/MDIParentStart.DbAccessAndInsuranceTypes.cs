@@ -30,7 +30,7 @@ namespace EvviZo
             //ドメイン許可のユーザーが参照できるか調べる
             try
             {
-                using (var hlr = new SqlConnection(ac.Q))
+                using (var hlr = new SqlConnection(ac.ConnectionString1))
                 {
                     hlr.Open();
                     var cmd = hlr.CreateCommand();
@@ -78,7 +78,7 @@ namespace EvviZo
                 {
                     // Uses the tsd connection, not Q. If this step fails, the method returns
                     // before touching any login, so the grants are never applied without it.
-                    using (var ssak = new SqlConnection(ac.tsd))
+                    using (var ssak = new SqlConnection(ac.ConnectionString2))
                     {
                         ssak.Open();
                         var cmd = ssak.CreateCommand();
@@ -100,7 +100,7 @@ namespace EvviZo
                 {
                     try
                     {
-                        using (var csif = new SqlConnection(ac.Q))
+                        using (var csif = new SqlConnection(ac.ConnectionString1))
                         {
                             var cmd = csif.CreateCommand();
                             csif.Open();
@@ -119,7 +119,7 @@ namespace EvviZo
                 {
                     try
                     {
-                        using (var SESOURCE = new SqlConnection(ac.Q))
+                        using (var SESOURCE = new SqlConnection(ac.ConnectionString1))
                         {
                             var cmd = SESOURCE.CreateCommand();
                             SESOURCE.Open();
@@ -151,7 +151,7 @@ namespace EvviZo
 
 
             //ドメイン許可のユーザーが参照できるか調べる
-            using (var pbypCount = new SqlConnection(ac.Q))
+            using (var pbypCount = new SqlConnection(ac.ConnectionString1))
             {
                 try
                 {
@@ -196,7 +196,7 @@ namespace EvviZo
             {
                 try
                 {
-                    using (var csif = new SqlConnection(ac.tsd))
+                    using (var csif = new SqlConnection(ac.ConnectionString2))
                     {
                         csif.Open();
                         SqlCommand cmd = csif.CreateCommand();
@@ -217,7 +217,7 @@ namespace EvviZo
                 {
                     try
                     {
-                        using (var SESOURCE = new SqlConnection(ac.Q))
+                        using (var SESOURCE = new SqlConnection(ac.ConnectionString1))
                         {
                             var cmd = SESOURCE.CreateCommand();
                             SESOURCE.Open();
@@ -236,7 +236,7 @@ namespace EvviZo
                 {
                     try
                     {
-                        using (var csif = new SqlConnection(ac.Q))
+                        using (var csif = new SqlConnection(ac.ConnectionString1))
                         {
                             var cmd = csif.CreateCommand();
                             csif.Open();
@@ -270,7 +270,7 @@ namespace EvviZo
             string ebma = ac.nz;
             bool bool1 = false;
             bool bool2 = false;
-            using (var pbypCount = new SqlConnection(ac.Q))
+            using (var pbypCount = new SqlConnection(ac.ConnectionString1))
             {
                 try
                 {
@@ -318,14 +318,14 @@ namespace EvviZo
             {
                 // This statement runs on its own connection before the transaction opens. It is
                 // not rolled back if the migration below fails.
-                using (var csif = new SqlConnection(ac.tsd))
+                using (var csif = new SqlConnection(ac.ConnectionString2))
                 {
                 csif.Open();
                 SqlCommand cmd = csif.CreateCommand();
                 cmd.CommandText = yyj() + ac.MST_INS_PLAN + accm();
                 cmd.ExecuteNonQuery();
                 }
-                using (var csif = new SqlConnection(ac.tsd))
+                using (var csif = new SqlConnection(ac.ConnectionString2))
                 {
                     csif.Open();
                     SqlCommand cmd = csif.CreateCommand();
@@ -351,7 +351,7 @@ namespace EvviZo
             {
                 try
                 {
-                    using (var SESOURCE = new SqlConnection(ac.Q))
+                    using (var SESOURCE = new SqlConnection(ac.ConnectionString1))
                     {
                     var cmd = SESOURCE.CreateCommand();
                     SESOURCE.Open();
@@ -370,7 +370,7 @@ namespace EvviZo
             {
                 try
                 {
-                    using (var csif = new SqlConnection(ac.Q))
+                    using (var csif = new SqlConnection(ac.ConnectionString1))
                     {
                         var cmd = csif.CreateCommand();
                         csif.Open();

@@ -19,7 +19,7 @@ namespace EvviZo
             }
 
             var nicknameTable = new DataTable();
-            var adapter = new SqlDataAdapter(g.kk.ypv() + ac.TBL_PCNICKNAME + g.kk.advt() + EscapeSqlLiteral(m_mac_or_ip_addr) + g.kk.aapp(), ac.Q);
+            var adapter = new SqlDataAdapter(g.kk.ypv() + ac.TBL_PCNICKNAME + g.kk.advt() + EscapeSqlLiteral(m_mac_or_ip_addr) + g.kk.aapp(), ac.ConnectionString1);
             try
             {
                 adapter.Fill(nicknameTable);
@@ -40,7 +40,7 @@ namespace EvviZo
 
             EtcFunction.SetRegValue_System((string)g.kk.advs(), m_mac_or_ip_addr + g.kk.zae() + m_pc_nickname);
 
-            var connection = new SqlConnection(ac.Q);
+            var connection = new SqlConnection(ac.ConnectionString1);
             try
             {
                 connection.Open();
@@ -85,7 +85,7 @@ namespace EvviZo
             }
 
             var storedId = "";
-            var readConnection = new SqlConnection(ac.Q);
+            var readConnection = new SqlConnection(ac.ConnectionString1);
             try
             {
                 readConnection.Open();
@@ -117,7 +117,7 @@ namespace EvviZo
             string currentId = EtcFunction.z();
             if (Operators.CompareString(storedId, "", false) == 0)
             {
-                var insertConnection = new SqlConnection(ac.Q);
+                var insertConnection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     insertConnection.Open();
@@ -146,7 +146,7 @@ namespace EvviZo
 
             if (Operators.CompareString(currentId, storedId, false) != 0)
             {
-                var updateConnection = new SqlConnection(ac.Q);
+                var updateConnection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     updateConnection.Open();
@@ -181,7 +181,7 @@ namespace EvviZo
             karteNo = rawKarteNo.TrimEnd(separators);
             if (!EtcFunction.ExistKarteNo(karteNo))
             {
-                var connection = new SqlConnection(ac.Q);
+                var connection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     try
@@ -231,7 +231,7 @@ namespace EvviZo
 
         private void wa(string custNo)
         {
-            var adapter = new SqlDataAdapter(g.kk.ypv() + ac.TBL_CUSTDATA + g.kk.aaqe() + EscapeSqlLiteral(custNo) + g.kk.ydw(), ac.Q);
+            var adapter = new SqlDataAdapter(g.kk.ypv() + ac.TBL_CUSTDATA + g.kk.aaqe() + EscapeSqlLiteral(custNo) + g.kk.ydw(), ac.ConnectionString1);
             var table = new DataTable();
             adapter.Fill(table);
             if (table.Rows.Count == 0)

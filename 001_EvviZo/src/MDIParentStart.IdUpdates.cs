@@ -22,7 +22,7 @@ namespace EvviZo
             var as2 = PCK7SYS1.ac.nx;
             var var2 = false;
             var var3 = false;
-            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.Q);
+            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
             try
             {
                 var sqlCommand = sqlConnection.CreateCommand();
@@ -84,7 +84,7 @@ namespace EvviZo
             {
                 // The master updates go to the tsd connection, while the registration checks and
                 // the login row use Q.
-                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.tsd);
+                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.ConnectionString2);
                 try
                 {
                     sqlConnection4.Open();
@@ -141,7 +141,7 @@ namespace EvviZo
             if (!var2)
                 try
                 {
-                    var x2 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x2 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand7 = x2.CreateCommand();
@@ -166,7 +166,7 @@ namespace EvviZo
             {
                 try
                 {
-                    var x4 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x4 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand9 = x4.CreateCommand();
@@ -198,7 +198,7 @@ namespace EvviZo
             var as2 = PCK7SYS1.ac.ny;
             var var2 = false;
             var var3 = false;
-            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.Q);
+            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
             try
             {
                 var sqlCommand = sqlConnection.CreateCommand();
@@ -246,7 +246,7 @@ namespace EvviZo
 
             try
             {
-                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.tsd);
+                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.ConnectionString2);
                 try
                 {
                     sqlConnection4.Open();
@@ -275,7 +275,7 @@ namespace EvviZo
             if (!var2)
                 try
                 {
-                    var x2 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x2 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand7 = x2.CreateCommand();
@@ -298,7 +298,7 @@ namespace EvviZo
             {
                 try
                 {
-                    var x4 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x4 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand9 = x4.CreateCommand();
@@ -332,7 +332,7 @@ namespace EvviZo
             var as2 = PCK7SYS1.ac.J;
             var var2 = false;
             var var3 = false;
-            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.Q);
+            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
             try
             {
                 var sqlCommand = sqlConnection.CreateCommand();
@@ -379,7 +379,7 @@ namespace EvviZo
 
             try
             {
-                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.Q);
+                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                 try
                 {
                     sqlConnection4.Open();
@@ -464,7 +464,7 @@ namespace EvviZo
             if (!var2)
                 try
                 {
-                    var x2 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x2 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand7 = x2.CreateCommand();
@@ -487,7 +487,7 @@ namespace EvviZo
             {
                 try
                 {
-                    var x4 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x4 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand9 = x4.CreateCommand();
@@ -533,7 +533,7 @@ namespace EvviZo
                     as1 = as1 + " AND MST_BLOOD_EXAM_NAME.INSPECTION_CD =" + PCK7SYS1.ac.PCK6_BLD_EXAM_FRMT + ".INSPECTION_CD";
                     as1 = as1 + (string)global::g.kk.accx();
                     as1 = as1 + " ";
-                    var uSownUpdata = new SqlConnection(PCK7SYS1.ac.tsd);
+                    var uSownUpdata = new SqlConnection(PCK7SYS1.ac.ConnectionString2);
                     try
                     {
                         uSownUpdata.Open();
@@ -617,7 +617,7 @@ namespace EvviZo
             var as2 = PCK7SYS1.ac.V;
             var var2 = false;
             var var3 = false;
-            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.Q);
+            SqlConnection sqlConnection = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
             try
             {
                 var sqlCommand = sqlConnection.CreateCommand();
@@ -667,7 +667,7 @@ namespace EvviZo
 
             try
             {
-                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.tsd);
+                SqlConnection sqlConnection4 = new SqlConnection(PCK7SYS1.ac.ConnectionString2);
                 try
                 {
                     sqlConnection4.Open();
@@ -700,7 +700,7 @@ namespace EvviZo
             if (!var2)
                 try
                 {
-                    var x2 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x2 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand7 = x2.CreateCommand();
@@ -723,7 +723,7 @@ namespace EvviZo
             {
                 try
                 {
-                    var x4 = new SqlConnection(PCK7SYS1.ac.Q);
+                    var x4 = new SqlConnection(PCK7SYS1.ac.ConnectionString1);
                     try
                     {
                         var sqlCommand9 = x4.CreateCommand();

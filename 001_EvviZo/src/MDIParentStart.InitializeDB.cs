@@ -13,7 +13,7 @@ namespace EvviZo
             var foundversion = false;
             // Open is outside the try. If the server cannot be reached, the exception leaves this
             // method instead of being swallowed.
-            using (var dbConnection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+            using (var dbConnection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
             {
                 System.Data.SqlClient.SqlCommand dbCommand = dbConnection.CreateCommand();
                 dbConnection.Open();
@@ -90,7 +90,7 @@ namespace EvviZo
                 var dt = default(System.Data.DataTable);
                 try
                 {
-                    var adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.acgh() + global::w.ac.TBL_VACCINE + (string)global::g.kk.acgi(), global::w.ac.Q);
+                    var adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.acgh() + global::w.ac.TBL_VACCINE + (string)global::g.kk.acgi(), global::w.ac.ConnectionString1);
                     dt = new System.Data.DataTable();
                     adapter.Fill(dt);
 
@@ -136,7 +136,7 @@ namespace EvviZo
                         WhereStr.Append((string)global::g.kk.ycw());
                         WhereStr.Append((string)global::g.kk.acgl());
 
-                        var adapter = new System.Data.SqlClient.SqlDataAdapter(WhereStr.ToString(), w.ac.Q);
+                        var adapter = new System.Data.SqlClient.SqlDataAdapter(WhereStr.ToString(), w.ac.ConnectionString1);
                         var sqlDt = new System.Data.DataTable();
                         adapter.Fill(sqlDt);
                         foreach (System.Data.DataRow row in sqlDt.Rows)
@@ -161,7 +161,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    using (var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                    using (var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                     {
                         var command = connection.CreateCommand();
                         try
@@ -249,7 +249,7 @@ namespace EvviZo
                 // are swallowed.
                 if (!found)
                 {
-                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -274,7 +274,7 @@ namespace EvviZo
                 }
                 else if (!foundversion)
                 {
-                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -307,7 +307,7 @@ namespace EvviZo
             var TargetDBName = w.ac.X;
             var found = false;
             var foundversion = false;
-            using (var dbConnection = new System.Data.SqlClient.SqlConnection(w.ac.Q))
+            using (var dbConnection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
             {
                 System.Data.SqlClient.SqlCommand dbCommand = dbConnection.CreateCommand();
                 dbConnection.Open();
@@ -374,7 +374,7 @@ namespace EvviZo
                 var updateVersionList = new List<int>();
                 // There is no try here. A failure while reading the blood-exam table propagates
                 // out of the method.
-                using (var adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.acfu() + global::w.ac.TBL_BLOOD_EXAM + (string)global::g.kk.yqa(), global::w.ac.Q))
+                using (var adapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.acfu() + global::w.ac.TBL_BLOOD_EXAM + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1))
                 {
                     var dt = new System.Data.DataTable();
                     adapter.Fill(dt);
@@ -391,7 +391,7 @@ namespace EvviZo
                     {
                         var tableid = updateVersionList[i - 1];
                         var filterData = new System.Data.DataTable();
-                        var dataadapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM_DATA + (string)global::g.kk.acfw() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(tableid) + (string)global::g.kk.acfx(), global::w.ac.Q);
+                        var dataadapter = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM_DATA + (string)global::g.kk.acfw() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(tableid) + (string)global::g.kk.acfx(), global::w.ac.ConnectionString1);
                         dataadapter.Fill(filterData);
                         var IDList = new List<int>();
                         foreach (System.Data.DataRow dr in filterData.Rows)
@@ -443,7 +443,7 @@ namespace EvviZo
                     // into one DELETE statement inside a transaction.
                     if (deleteTableidlist.Count > 0)
                     {
-                        using (var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                        using (var connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                         {
                             var command = connection.CreateCommand();
                             // Open is outside the try, so a connection failure here propagates
@@ -486,7 +486,7 @@ namespace EvviZo
 
                 if (!found)
                 {
-                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -509,7 +509,7 @@ namespace EvviZo
                 }
                 else if (!foundversion)
                 {
-                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.Q))
+                    using (var dbConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
                     {
                         try
                         {

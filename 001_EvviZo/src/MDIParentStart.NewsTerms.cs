@@ -114,7 +114,7 @@ namespace EvviZo
             int currentRevision = 1;
             string versionText = "";
 
-            using (SqlConnection connection = new SqlConnection(ac.Q))
+            using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
             {
                 try
                 {
@@ -174,7 +174,7 @@ namespace EvviZo
             bool isMatched = false;
             bool flag = false;
 
-            using (SqlConnection connection = new SqlConnection(ac.tsd))
+            using (SqlConnection connection = new SqlConnection(ac.ConnectionString2))
             {
                 try
                 {
@@ -267,7 +267,7 @@ namespace EvviZo
             bool isMatched = false;
             DataTable options = new DataTable();
 
-            using (SqlDataAdapter adapter = new SqlDataAdapter(kk.ypv() + ac.MST_INS + kk.yqa(), ac.tsd))
+            using (SqlDataAdapter adapter = new SqlDataAdapter(kk.ypv() + ac.MST_INS + kk.yqa(), ac.ConnectionString2))
             {
                 adapter.Fill(options);
             }
@@ -523,7 +523,7 @@ namespace EvviZo
             string newVersion = F(newsInfo, kk.achu());
             string currentVersion = "";
 
-            using (SqlConnection connection = new SqlConnection(ac.Q))
+            using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
             {
                 try
                 {

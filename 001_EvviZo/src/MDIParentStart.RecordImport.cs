@@ -386,7 +386,7 @@ namespace EvviZo
 				}
 				try
 				{
-					using (SqlConnection connection = new SqlConnection(ac.tsd))
+					using (SqlConnection connection = new SqlConnection(ac.ConnectionString2))
 					{
 						connection.Open();
 						SqlCommand cmd = connection.CreateCommand();

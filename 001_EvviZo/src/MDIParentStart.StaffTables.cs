@@ -27,7 +27,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection conCia = new SqlConnection(w.ac.tsd))
+				using (SqlConnection conCia = new SqlConnection(w.ac.ConnectionString2))
 				{
 					conCia.Open();
 					SqlCommand cmd = conCia.CreateCommand();
@@ -305,7 +305,7 @@ namespace EvviZo
 		{
 			try
 			{
-				using (SqlConnection cnnBM = new SqlConnection(w.ac.tsd))
+				using (SqlConnection cnnBM = new SqlConnection(w.ac.ConnectionString2))
 				{
 					cnnBM.Open();
 					SqlCommand cmdBM = cnnBM.CreateCommand();
@@ -366,7 +366,7 @@ namespace EvviZo
 			{
 				DataTable dtWork = new DataTable();
 
-				using (SqlConnection cnn2 = new SqlConnection(w.ac.Q))
+				using (SqlConnection cnn2 = new SqlConnection(w.ac.ConnectionString1))
 				{
 					cnn2.Open();
 					SqlCommand cmdTBL = cnn2.CreateCommand();
@@ -382,7 +382,7 @@ namespace EvviZo
 						case global::w.ac.ProductType.Light:
 						case global::w.ac.ProductType.Standard:
 							{
-								using (SqlConnection cnnTBL = new SqlConnection(w.ac.Q))
+								using (SqlConnection cnnTBL = new SqlConnection(w.ac.ConnectionString1))
 								{
 									cnnTBL.Open();
 									SqlCommand cmd1 = cnnTBL.CreateCommand();
@@ -500,7 +500,7 @@ namespace EvviZo
 			string strSendMsg = "";
 			try
 			{
-				using (SqlConnection cnnTBL = new SqlConnection(w.ac.tsd))
+				using (SqlConnection cnnTBL = new SqlConnection(w.ac.ConnectionString2))
 				{
 					cnnTBL.Open();
 					SqlCommand cmdTBL = cnnTBL.CreateCommand();

@@ -204,7 +204,7 @@ namespace EvviZo
                 var strNdCode = w.ag.X();
                 if (strNdCode == "")
                 {
-                    using (var cn = new SqlConnection(w.ac.tsd))
+                    using (var cn = new SqlConnection(w.ac.ConnectionString2))
                     {
                         cn.Open();
                         SqlCommand cm = cn.CreateCommand();
@@ -247,7 +247,7 @@ namespace EvviZo
             bool result1 = false;
             bool result2 = false;
 
-            using (var cn = new SqlConnection(w.ac.Q))
+            using (var cn = new SqlConnection(w.ac.ConnectionString1))
             {
                 var cm = cn.CreateCommand();
                 cn.Open();
@@ -328,7 +328,7 @@ namespace EvviZo
                     (string)g.kk.achk());
                 strSQL.Append(
                     (string)g.kk.yqa());
-                using (var da = new SqlDataAdapter(strSQL.ToString(), w.ac.Q))
+                using (var da = new SqlDataAdapter(strSQL.ToString(), w.ac.ConnectionString1))
                 {
                     da.Fill(t);
                 }
@@ -393,7 +393,7 @@ namespace EvviZo
 
                     strSQL.Append((string)g.kk.ytg());
 
-                    using (var cn = new SqlConnection(w.ac.Q))
+                    using (var cn = new SqlConnection(w.ac.ConnectionString1))
                     {
                         var cm = cn.CreateCommand();
 
@@ -422,7 +422,7 @@ namespace EvviZo
                 // updated. The marker is never written twice.
                 if (!result1)
                 {
-                    using (var cn = new SqlConnection(w.ac.Q))
+                    using (var cn = new SqlConnection(w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -444,7 +444,7 @@ namespace EvviZo
 
                 else if (!result2)
                 {
-                    using (var cn = new SqlConnection(w.ac.Q))
+                    using (var cn = new SqlConnection(w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -477,7 +477,7 @@ namespace EvviZo
             bool result1 = false;
             bool result2 = false;
 
-            using (var cn = new SqlConnection(w.ac.Q))
+            using (var cn = new SqlConnection(w.ac.ConnectionString1))
             {
                 var cm = cn.CreateCommand();
                 cn.Open();
@@ -543,7 +543,7 @@ namespace EvviZo
                 var t = new DataTable();
 
                 string strSQL = (string)g.kk.acgv() + w.ac.TBL_PETDATA + (string)g.kk.acgw();
-                using (var da = new SqlDataAdapter(strSQL, w.ac.Q))
+                using (var da = new SqlDataAdapter(strSQL, w.ac.ConnectionString1))
                 {
                     da.Fill(t);
                 }
@@ -556,7 +556,7 @@ namespace EvviZo
                     listId.Add(Conversions.ToInteger(row[(string)g.kk.yha()]));
                 }
 
-                using (var cn = new SqlConnection(w.ac.Q))
+                using (var cn = new SqlConnection(w.ac.ConnectionString1))
                 {
                     var cm = cn.CreateCommand();
 
@@ -610,7 +610,7 @@ namespace EvviZo
 
                 listId.Clear();
                 strSQL = (string)g.kk.acha() + w.ac.TBL_PETDATA + (string)g.kk.achb();
-                using (var da = new SqlDataAdapter(strSQL, w.ac.Q))
+                using (var da = new SqlDataAdapter(strSQL, w.ac.ConnectionString1))
                 {
                     da.Fill(t);
                 }
@@ -620,7 +620,7 @@ namespace EvviZo
                     listId.Add(Conversions.ToInteger(row[(string)g.kk.yha()]));
                 }
 
-                using (var cn = new SqlConnection(w.ac.Q))
+                using (var cn = new SqlConnection(w.ac.ConnectionString1))
                 {
                     var cm = cn.CreateCommand();
 
@@ -677,7 +677,7 @@ namespace EvviZo
                 // pass fails.
                 if (!result1)
                 {
-                    using (var cn = new SqlConnection(w.ac.Q))
+                    using (var cn = new SqlConnection(w.ac.ConnectionString1))
                     {
                         try
                         {
@@ -699,7 +699,7 @@ namespace EvviZo
 
                 else if (!result2)
                 {
-                    using (var cn = new SqlConnection(w.ac.Q))
+                    using (var cn = new SqlConnection(w.ac.ConnectionString1))
                     {
                         try
                         {

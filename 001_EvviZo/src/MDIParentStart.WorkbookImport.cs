@@ -35,7 +35,7 @@ namespace EvviZo
             {
                 string sql = (string)ResourceStrings.abtr() + AppConfig.wG + (string)ResourceStrings.yqa();
                 DataTable table_setting = new DataTable();
-                using (SqlDataAdapter sql_result = new SqlDataAdapter(sql, AppConfig.tsd))
+                using (SqlDataAdapter sql_result = new SqlDataAdapter(sql, AppConfig.ConnectionString2))
                 {
                     sql_result.Fill(table_setting);
                 }
@@ -296,7 +296,7 @@ namespace EvviZo
                 {
                     try
                     {
-                        using (SqlConnection sqlConnection = new SqlConnection(AppConfig.tsd))
+                        using (SqlConnection sqlConnection = new SqlConnection(AppConfig.ConnectionString2))
                         {
                             sqlConnection.Open();
                             SqlCommand sqlCommand = sqlConnection.CreateCommand();

@@ -442,7 +442,7 @@ namespace EvviZo
 		internal static DataTable GetLastSpec(int petId, int specId)
 		{
 			DataTable last = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand cmd = new SqlCommand("select top 1 * from " + global::w.ac.TBL_SPEC + " where " + (string)global::g.kk.yha() + " = @pet_id and " + (string)global::g.kk.yhl() + " <> @spec_id and delete_flg = 0 order by " + (string)global::g.kk.yhl() + " desc", cn);
 				cmd.Parameters.AddWithValue("@pet_id", petId);

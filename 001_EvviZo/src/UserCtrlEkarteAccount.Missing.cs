@@ -51,7 +51,7 @@ namespace EvviZo
 			DataTable sets = new DataTable();
 			try
 			{
-				using (SqlDataAdapter adapter = new SqlDataAdapter("select * from " + global::w.ac.MST_SPECSET, global::w.ac.tsd))
+				using (SqlDataAdapter adapter = new SqlDataAdapter("select * from " + global::w.ac.MST_SPECSET, global::w.ac.ConnectionString2))
 				{
 					adapter.Fill(sets);
 				}
@@ -229,7 +229,7 @@ namespace EvviZo
 		internal static DataTable ReadBySpecId(string table, int specId)
 		{
 			DataTable rows = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.Q))
+			using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand cmd = new SqlCommand("select * from " + table + " where " + (string)global::g.kk.yhl() + " = @spec_id", cn);
 				cmd.Parameters.AddWithValue("@spec_id", specId);
@@ -243,7 +243,7 @@ namespace EvviZo
 		internal static DataTable ReadSetDetails(object setId)
 		{
 			DataTable details = new DataTable();
-			using (SqlConnection cn = new SqlConnection(global::w.ac.tsd))
+			using (SqlConnection cn = new SqlConnection(global::w.ac.ConnectionString2))
 			{
 				SqlCommand cmd = new SqlCommand("select * from " + global::w.ac.MST_SPECSET_DETAIL + " where SET_ID = @set_id", cn);
 				cmd.Parameters.AddWithValue("@set_id", setId);

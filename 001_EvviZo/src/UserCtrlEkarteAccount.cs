@@ -2100,7 +2100,7 @@ namespace EvviZo
             this._ryokinTable.Clear();
             try
             {
-                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat("select * from ", global::w.ac.MST_RYOKIN, " order by ryokin_category, ryokin_code"), global::w.ac.tsd);
+                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat("select * from ", global::w.ac.MST_RYOKIN, " order by ryokin_category, ryokin_code"), global::w.ac.ConnectionString2);
                 adapter.Fill(this._ryokinTable);
             }
             catch (Exception ex)
@@ -2118,7 +2118,7 @@ namespace EvviZo
             this._ryokinCategoryTable.Clear();
             try
             {
-                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat("select * from ", global::w.ac.MST_RYOKIN_CATEGORY), global::w.ac.tsd);
+                SqlDataAdapter adapter = new SqlDataAdapter(string.Concat("select * from ", global::w.ac.MST_RYOKIN_CATEGORY), global::w.ac.ConnectionString2);
                 adapter.Fill(this._ryokinCategoryTable);
             }
             catch (Exception ex)
@@ -2301,7 +2301,7 @@ namespace EvviZo
         {
             List<string[]> items = new List<string[]>();
             string sql = string.Concat("select * from ", global::w.ac.MST_RYOKIN_CATEGORY, " where category_id = ", Conversions.ToString(categoryId));
-            SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.tsd);
+            SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.ConnectionString2);
             DataTable table;
             try
             {
@@ -2357,7 +2357,7 @@ namespace EvviZo
         {
             bool useSort = false;
             string sql = string.Concat("select * from ", global::w.ac.MST_RYOKIN_CATEGORY, " where category_id = ", Conversions.ToString(categoryId));
-            SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.tsd);
+            SqlDataAdapter adapter = new SqlDataAdapter(sql, global::w.ac.ConnectionString2);
             DataTable table;
             try
             {
@@ -2412,7 +2412,7 @@ namespace EvviZo
         private void BuildSearchScript()
         {
             string formatText = "";
-            SqlDataAdapter adapter = new SqlDataAdapter(string.Concat("select * from ", global::w.ac.w9, " where format_id = 4"), global::w.ac.Q);
+            SqlDataAdapter adapter = new SqlDataAdapter(string.Concat("select * from ", global::w.ac.w9, " where format_id = 4"), global::w.ac.ConnectionString1);
             DataTable table;
             try
             {
@@ -2636,7 +2636,7 @@ namespace EvviZo
                 sb.Append(" order by uriage_no desc");
                 using (var dt = new DataTable())
                 {
-                    using (var cn = new SqlConnection(global::w.ac.Q))
+                    using (var cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         cn.Open();
                         var cmd = cn.CreateCommand();
@@ -2731,7 +2731,7 @@ namespace EvviZo
             {
                 this._clinicTable = new DataTable();
                 this._vetTable = new DataTable();
-                using (var cn = new SqlConnection(global::w.ac.tsd))
+                using (var cn = new SqlConnection(global::w.ac.ConnectionString2))
                 {
                     cn.Open();
                     SqlCommand cd = cn.CreateCommand();
@@ -3188,7 +3188,7 @@ namespace EvviZo
                 string rankText = "";
                 try
                 {
-                    using (var cn = new SqlConnection(global::w.ac.Q))
+                    using (var cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         cn.Open();
                         SqlCommand sqlCommand = new SqlCommand("select spec_rank from " + global::w.ac.TBL_SPEC + " where spec_id = " + Conversions.ToString(specId) + " and delete_flg = 0", cn);
@@ -3372,7 +3372,7 @@ namespace EvviZo
             {
                 try
                 {
-                    using (var cn = new SqlConnection(global::w.ac.Q))
+                    using (var cn = new SqlConnection(global::w.ac.ConnectionString1))
                     {
                         cn.Open();
                         SqlCommand cmd = cn.CreateCommand();
@@ -3478,7 +3478,7 @@ namespace EvviZo
             string pcName = "";
             try
             {
-                using (var cn = new SqlConnection(global::w.ac.Q))
+                using (var cn = new SqlConnection(global::w.ac.ConnectionString1))
                 {
                     cn.Open();
                     var cmd = cn.CreateCommand();

@@ -50,7 +50,7 @@ namespace EvviZo
                 + " JOIN " + global::w.ac.TBL_PETDATA + " P ON (S.PET_ID = P.PETID) JOIN " + global::w.ac.TBL_CUSTDATA + " C ON (C.customer_id = P.customer_id)"
                 + " WHERE S.SLIP_DATE >= @beginday AND S.SLIP_DATE <= @endday" + (cbx_petkind.Text != "" ? " AND P.KIND = @kind" : "");
             DataTable sales = new DataTable();
-            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.Q))
+            using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1))
             {
                 adapter.SelectCommand.Parameters.AddWithValue("@beginday", begin.ToString("yyyy/MM/dd"));
                 adapter.SelectCommand.Parameters.AddWithValue("@endday", end.ToString("yyyy/MM/dd") + " 23:59:59");

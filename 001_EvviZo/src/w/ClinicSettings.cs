@@ -252,7 +252,7 @@ namespace w
             dtVeterinarys = new DataTable();
             // The table is replaced, not merged, on every call, so each call reflects the current
             // master rows.
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_VET + Convert.ToString(global::g.kk.zdd()), ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_VET + Convert.ToString(global::g.kk.zdd()), ac.ConnectionString2);
             try {
                 adapter.Fill(dtVeterinarys);
             }
@@ -292,7 +292,7 @@ namespace w
             dtStaffs = new DataTable();
             // The adapter is never disposed here, unlike the other loaders; only Fill runs, and an
             // exception is not caught.
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_STAFF + Convert.ToString(global::g.kk.aamy()), ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_STAFF + Convert.ToString(global::g.kk.aamy()), ac.ConnectionString2);
             adapter.Fill(dtStaffs);
         }
 
@@ -346,20 +346,20 @@ namespace w
         // 帳票印字設定の読み込み
         internal static void LoadPrtSetting() {
             dtPrtSetting__ = new DataTable();
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_SETTING, ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_SETTING, ac.ConnectionString2);
             // Loading the print settings also reloads the print start positions, so callers need
             // not call LoadPrtPos afterwards.
             adapter.Fill(dtPrtSetting__);
 
             dtPrtPos__ = new DataTable();
-            adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_POS, ac.tsd);
+            adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_POS, ac.ConnectionString2);
             adapter.Fill(dtPrtPos__);
         }
 
         // 印刷開始位置の読み込み
         internal static void LoadPrtPos() {
             dtPrtPos__ = new DataTable();
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_POS, ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_POS, ac.ConnectionString2);
             try {
                 adapter.Fill(dtPrtPos__);
             }
@@ -377,7 +377,7 @@ namespace w
             DataTable dtTmp = new DataTable();
             // Reads the settings afresh into a local table; the cached print setting table is not
             // used or updated.
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_SETTING, ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_PRT_SETTING, ac.ConnectionString2);
             try {
                 adapter.Fill(dtTmp);
             }
@@ -417,7 +417,7 @@ namespace w
             var bx = false;
 
             // 最新化
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_GENERAL, ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_GENERAL, ac.ConnectionString2);
             try {
                 var dt = new DataTable();
                 adapter.Fill(dt);
@@ -442,7 +442,7 @@ namespace w
             dtUserDef_ = new DataTable();
 
             try {
-                var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_DM_USERDEF, ac.tsd);
+                var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_DM_USERDEF, ac.ConnectionString2);
 
                 try {
                     adapter.Fill(dtUserDef_);
@@ -520,7 +520,7 @@ namespace w
 
             // Errors are swallowed, so the table may stay empty but is never null after this call.
             try {
-                var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_CUSTTYPE, ac.tsd);
+                var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_CUSTTYPE, ac.ConnectionString2);
 
                 try {
                     adapter.Fill(dtCustType_);
@@ -554,7 +554,7 @@ namespace w
 
             // Reads the customer type master directly, independent of the cached customer type
             // table.
-            SqlDataAdapter adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_CUSTTYPE, ac.tsd);
+            SqlDataAdapter adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_CUSTTYPE, ac.ConnectionString2);
 
             DataTable dt;
             try {
@@ -578,7 +578,7 @@ namespace w
             var lstItems = new List<string>();
 
             // Not cached: the next-reason master is queried on every call.
-            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_NEXT_REASON + Convert.ToString(global::g.kk.aamg()), ac.tsd);
+            var adapter = new SqlDataAdapter(Convert.ToString(global::g.kk.ypv()) + ac.MST_NEXT_REASON + Convert.ToString(global::g.kk.aamg()), ac.ConnectionString2);
 
             DataTable dt;
             try {
@@ -758,7 +758,7 @@ namespace w
             dtRyokinCategory_ = new DataTable();
             try {
                 var sql = Convert.ToString(global::g.kk.ypv()) + ac.MST_RYOKIN_CATEGORY + Convert.ToString(global::g.kk.aakr());
-                var adapter = new SqlDataAdapter(sql, ac.tsd);
+                var adapter = new SqlDataAdapter(sql, ac.ConnectionString2);
 
                 try {
                     adapter.Fill(dtRyokinCategory_);
@@ -779,7 +779,7 @@ namespace w
             if (strReturn == null) {
                 try {
                     var sql = Convert.ToString(global::g.kk.zke()) + ac.MST_RYOKIN_CATEGORY + Convert.ToString(global::g.kk.aakp());
-                    var adapter = new SqlDataAdapter(sql, ac.tsd);
+                    var adapter = new SqlDataAdapter(sql, ac.ConnectionString2);
                     try {
                         var dt = new DataTable();
                         adapter.Fill(dt);

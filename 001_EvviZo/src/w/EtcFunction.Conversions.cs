@@ -130,7 +130,7 @@ namespace w
 			/// </summary>
 			internal static bool ExistKarteNo(string karte_no)
 			{
-				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.Q))
+				using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
 				{
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					command.CommandText = (string)global::g.kk.yxz() + ac.TBL_PETDATA + (string)global::g.kk.bzjt();

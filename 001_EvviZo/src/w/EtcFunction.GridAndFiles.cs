@@ -151,7 +151,7 @@ namespace w
 			{
 				List<int> itemIds = new List<int>();
 				DataTable table = new DataTable();
-				SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(new string[] { (string)kk.abkr(), ac.TBL_SPEC, (string)kk.abks(), ac.TBL_SPEC_DETAIL, (string)kk.abku(), Conversions.ToString(specId) }), ac.Q);
+				SqlDataAdapter adapter = new SqlDataAdapter(string.Concat(new string[] { (string)kk.abkr(), ac.TBL_SPEC, (string)kk.abks(), ac.TBL_SPEC_DETAIL, (string)kk.abku(), Conversions.ToString(specId) }), ac.ConnectionString1);
 				try
 				{
 					adapter.Fill(table);
@@ -209,7 +209,7 @@ namespace w
 					(string)kk.abkt(),
 					(code ?? "").Replace("'", "''"),
 					(string)kk.aapp()
-				}), ac.Q);
+				}), ac.ConnectionString1);
 				try
 				{
 					adapter.Fill(table);
@@ -265,7 +265,7 @@ namespace w
 				EtcFunction.rnz = new DataTable();
 				try
 				{
-					SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)kk.ypv(), ac.w9, (string)kk.yqa()), ac.Q);
+					SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)kk.ypv(), ac.w9, (string)kk.yqa()), ac.ConnectionString1);
 					try
 					{
 						adapter.Fill(EtcFunction.rnz);

@@ -198,7 +198,7 @@ namespace w
 				DataTable petTable = new DataTable();
                 // The connection is disposed in the finally block even when Open or the query
                 // throws.
-                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.Q);
+                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1);
 				try
 				{
                     connection.Open();

@@ -177,7 +177,7 @@ namespace w
                             reader.Dispose();
                         }
                     }
-                    SqlConnection connection = new SqlConnection(ac.Q);
+                    SqlConnection connection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         string cmdText;
@@ -333,7 +333,7 @@ namespace w
                 if (xet() == ac.ProductType.Enterprise)
                 {
                     int val = -1;
-                    SqlConnection connection = new SqlConnection(ac.Q);
+                    SqlConnection connection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         SqlCommand command;
@@ -597,7 +597,7 @@ namespace w
         internal static bool CustomerCodeExists(string customerCode)
         {
             bool flag = false;
-            SqlConnection connection = new SqlConnection(ac.Q);
+            SqlConnection connection = new SqlConnection(ac.ConnectionString1);
             SqlCommand command;
             try
             {
@@ -629,7 +629,7 @@ namespace w
             try
             {
                 SqlCommand command;
-                SqlConnection connection = new SqlConnection(ac.Q);
+                SqlConnection connection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     connection.Open();
@@ -667,7 +667,7 @@ namespace w
                 DataTable table = new DataTable();
                 try
                 {
-                    SqlConnection connection = new SqlConnection(ac.Q);
+                    SqlConnection connection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         SqlCommand command;
@@ -723,7 +723,7 @@ namespace w
         internal static bool PetCodeExists(string petCode)
         {
             bool flag = false;
-            SqlConnection connection = new SqlConnection(ac.Q);
+            SqlConnection connection = new SqlConnection(ac.ConnectionString1);
             SqlCommand command;
             try
             {
@@ -748,7 +748,7 @@ namespace w
         internal static bool PetExists(int petNo)
         {
             bool flag = false;
-            SqlConnection connection = new SqlConnection(ac.Q);
+            SqlConnection connection = new SqlConnection(ac.ConnectionString1);
             SqlCommand command;
             try
             {
@@ -782,7 +782,7 @@ namespace w
                 DataTable table = new DataTable();
                 try
                 {
-                    SqlConnection connection = new SqlConnection(ac.Q);
+                    SqlConnection connection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         SqlCommand command;

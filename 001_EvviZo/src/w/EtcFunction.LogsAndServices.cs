@@ -46,7 +46,7 @@ namespace w
                     // With no log files, no connection is opened and nothing is moved.
                     if (list.Count != 0)
                     {
-                        SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                        SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                         try
                         {
                             sqlConnection.Open();
@@ -559,7 +559,7 @@ namespace w
                 stringBuilder.Append(",@PATH_CODE");
                 stringBuilder.Append("," + Conversions.ToString(iWdata));
                 stringBuilder.Append(")");
-                SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                 SqlCommand sqlCommand;
                 try
                 {
@@ -609,7 +609,7 @@ namespace w
                 DataTable dataTable = new DataTable();
                 try
                 {
-                    SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                    SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         sqlConnection.Open();
@@ -742,7 +742,7 @@ namespace w
                 if (flag)
                 {
                     int num = 10000;
-                    SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                    SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         sqlConnection.Open();
@@ -794,7 +794,7 @@ namespace w
                 try
                 {
                     string text = "";
-                    SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                    SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         sqlConnection.Open();

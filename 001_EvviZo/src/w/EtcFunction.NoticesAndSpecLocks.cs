@@ -194,7 +194,7 @@ namespace w
                         return false;
                     // The address is put straight into the SQL text, so single quotes are doubled
                     // to keep the literal closed. True means at least one lock row matched.
-                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abod() + address?.Replace("'", "''") + (string)global::g.kk.aapp(), ac.Q);
+                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abod() + address?.Replace("'", "''") + (string)global::g.kk.aapp(), ac.ConnectionString1);
                     var dt = new DataTable();
                     sqlAdp.Fill(dt);
                     returnValue = dt.Rows.Count > 0;
@@ -209,7 +209,7 @@ namespace w
                 {
                     if (id == -1)
                         return false;
-                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abny() + address?.Replace("'", "''") + (string)global::g.kk.aapp(), ac.Q);
+                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abny() + address?.Replace("'", "''") + (string)global::g.kk.aapp(), ac.ConnectionString1);
                     var dt = new DataTable();
                     sqlAdp.Fill(dt);
                     returnValue = dt.Rows.Count > 0;
@@ -223,7 +223,7 @@ namespace w
                 {
                     // Any lock row for this id opens the dialog, showing the first row's holder.
                     // The release and notice run only when the dialog sets itw.
-                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id), ac.Q);
+                    var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id), ac.ConnectionString1);
                     var dt = new DataTable();
                     sqlAdp.Fill(dt);
                     if (dt.Rows.Count > 0)
@@ -242,7 +242,7 @@ namespace w
 
             internal static void DeleteOwnSpecLock(int id)
             {
-                using var cNN = new SqlConnection(ac.Q);
+                using var cNN = new SqlConnection(ac.ConnectionString1);
                 checked
                 {
                     try
@@ -272,7 +272,7 @@ namespace w
 
             internal static void DeleteSpecLocks(string address)
             {
-                using var cNN = new SqlConnection(ac.Q);
+                using var cNN = new SqlConnection(ac.ConnectionString1);
                 checked
                 {
                     cNN.Open();
@@ -297,7 +297,7 @@ namespace w
             internal static void ClearSpecLocks()
             {
                 string text = "";
-                using var cNN = new SqlConnection(ac.Q);
+                using var cNN = new SqlConnection(ac.ConnectionString1);
                 checked
                 {
                     cNN.Open();
@@ -325,7 +325,7 @@ namespace w
                 {
                     try
                     {
-                        using var cNN = new SqlConnection(ac.Q);
+                        using var cNN = new SqlConnection(ac.ConnectionString1);
                         cNN.Open();
                         var sqlCommand = cNN.CreateCommand();
                         text = (string)global::g.kk.yyl() + ac.Y + (string)global::g.kk.abog();
@@ -346,7 +346,7 @@ namespace w
                 {
                     try
                     {
-                        var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_RESERVE, ac.Q);
+                        var sqlAdp = new SqlDataAdapter((string)global::g.kk.ypv() + ac.TBL_RESERVE, ac.ConnectionString1);
                         var datatable = new DataTable();
                         sqlAdp.Fill(datatable);
                         // Reservations dated before today minus days are picked, so 0 selects
@@ -381,7 +381,7 @@ namespace w
             internal static decimal GetSalesTotal(int id)
             {
                 decimal returnValue = default;
-                var SQL = new SqlConnection(ac.Q);
+                var SQL = new SqlConnection(ac.ConnectionString1);
                 SqlCommand sqlCmd;
                 checked
                 {
@@ -649,7 +649,7 @@ namespace w
                 bool returnValue = true;
                 checked
                 {
-                    using var cNN = new SqlConnection(ac.Q);
+                    using var cNN = new SqlConnection(ac.ConnectionString1);
                     var sqlCommand = cNN.CreateCommand();
                     cNN.Open();
                     try
@@ -683,7 +683,7 @@ namespace w
                 checked
                 {
                     int returnValue;
-                    using (var cNN = new SqlConnection(ac.Q))
+                    using (var cNN = new SqlConnection(ac.ConnectionString1))
                     {
                         sqlCommand = cNN.CreateCommand();
                         // When includeAll is false an extra condition is appended. includeAll must

@@ -10,7 +10,7 @@ namespace w
 		// Whether a customer with this customer number is in the customer table.
 		internal static bool ExistsCustNo(string cust_no)
 		{
-			using (SqlConnection connection = new SqlConnection(ac.Q))
+			using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
 			{
 				SqlCommand command = connection.CreateCommand();
 				command.CommandText = "SELECT COUNT(*) FROM " + ac.TBL_CUSTDATA + " WHERE " + global::g.kk.aauf() + " = @no";

@@ -412,7 +412,7 @@ namespace w
 		/// </summary>
 		internal static void a(int id)
 		{
-			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.Q))
+			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
 			{
 				connection.Open();
 				System.Data.SqlClient.SqlCommand command = connection.CreateCommand();

@@ -22,7 +22,7 @@ namespace w
         internal static bool WriteSalesExportFile(int salesId) {
             DataTable table = new DataTable();
             try {
-                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.Q);
+                System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1);
                 using (connection) {
                     connection.Open();
                     System.Data.SqlClient.SqlCommand command = connection.CreateCommand();

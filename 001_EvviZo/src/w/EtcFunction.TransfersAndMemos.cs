@@ -148,7 +148,7 @@ namespace w
                 id = enumerator.Current;
                 // Face image file names come from a column; the fixed suffix kk.aaqr() is appended
                 // to form each file name.
-                SqlDataAdapter faceAdapter = new SqlDataAdapter(string.Format(kk.aaqp(), ac.TBL_FACEIMAGE, id), ac.Q);
+                SqlDataAdapter faceAdapter = new SqlDataAdapter(string.Format(kk.aaqp(), ac.TBL_FACEIMAGE, id), ac.ConnectionString1);
                 try
                 {
                     DataTable faceTable = new DataTable();
@@ -170,7 +170,7 @@ namespace w
                         faceAdapter.Dispose();
                     }
                 }
-                SqlDataAdapter imageAdapter = new SqlDataAdapter(string.Format(kk.aaqt(), ac.TBL_IMAGES, id), ac.Q);
+                SqlDataAdapter imageAdapter = new SqlDataAdapter(string.Format(kk.aaqt(), ac.TBL_IMAGES, id), ac.ConnectionString1);
                 try
                 {
                     DataTable imageTable = new DataTable();
@@ -437,7 +437,7 @@ namespace w
             {
                 DateTime dateTime = DateAndTime.Today;
                 string text = dateTime.ToString(kk.ydn());
-                SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     sqlConnection.Open();
@@ -478,7 +478,7 @@ namespace w
             {
                 try
                 {
-                    SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                    SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                     try
                     {
                         sqlConnection.Open();
@@ -516,7 +516,7 @@ namespace w
             bool hasMemo = false;
             try
             {
-                SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     sqlConnection.Open();
@@ -563,7 +563,7 @@ namespace w
             var customerId = -1;
             try
             {
-                var sqlConnection = new SqlConnection(ac.Q);
+                var sqlConnection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     sqlConnection.Open();
@@ -596,7 +596,7 @@ namespace w
         {
             try
             {
-                SqlConnection sqlConnection = new SqlConnection(ac.Q);
+                SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     sqlConnection.Open();

@@ -117,7 +117,7 @@ namespace w
 
             try
             {
-                using (SqlConnection con = new SqlConnection(ac.Q))
+                using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
                 {
                     con.Open();
 
@@ -169,7 +169,7 @@ namespace w
 
 
                 DataTable resertable = new DataTable();
-                using (SqlDataAdapter restableAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.Q))
+                using (SqlDataAdapter restableAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.ConnectionString1))
                 {
                     restableAdapter.Fill(resertable);
                 }
@@ -207,7 +207,7 @@ namespace w
                 sqlstr.Append(Res_SQL.ORDER_BY_VACCINE);
 
                 DataTable vaccinetable = new DataTable();
-                using (SqlDataAdapter vaccineAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.Q))
+                using (SqlDataAdapter vaccineAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.ConnectionString1))
                 {
                     vaccineAdapter.Fill(vaccinetable);
                 }
@@ -288,7 +288,7 @@ namespace w
                 sqlstr.Append(Res_SQL.ORDER_BY_FILARIA);
 
                 DataTable filariatable = new DataTable();
-                using (SqlDataAdapter filariatableAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.Q))
+                using (SqlDataAdapter filariatableAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.ConnectionString1))
                 {
                     filariatableAdapter.Fill(filariatable);
                 }
@@ -325,7 +325,7 @@ namespace w
 
 
                 DataTable nomitable = new DataTable();
-                using (SqlDataAdapter nomitableAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.Q))
+                using (SqlDataAdapter nomitableAdapter = new SqlDataAdapter(sqlstr.ToString(), ac.ConnectionString1))
                 {
                     nomitableAdapter.Fill(nomitable);
                 }

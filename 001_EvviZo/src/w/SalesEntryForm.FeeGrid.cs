@@ -235,7 +235,7 @@ namespace w
 			try
 			{
 				hxi.Clear();
-				using (SqlConnection SQLcnn = new SqlConnection(ac.tsd))
+				using (SqlConnection SQLcnn = new SqlConnection(ac.ConnectionString2))
 				{
 					SQLcnn.Open();
 
@@ -256,7 +256,7 @@ namespace w
 			try
 			{
 				hxj.Clear();
-				using (SqlConnection SQLcnn = new SqlConnection(ac.tsd))
+				using (SqlConnection SQLcnn = new SqlConnection(ac.ConnectionString2))
 				{
 					SQLcnn.Open();
 
@@ -312,7 +312,7 @@ namespace w
 			try
 			{
 				string sql = "SELECT * FROM " + ac.MST_RYOKIN_CATEGORY + " WHERE 区分=" + Convert.ToString(shubetu);
-				using (SqlDataAdapter SQLda = new SqlDataAdapter(sql, ac.tsd))
+				using (SqlDataAdapter SQLda = new SqlDataAdapter(sql, ac.ConnectionString2))
 				{
 					System.Data.DataTable hitsuKiji = new System.Data.DataTable();
 					SQLda.Fill(hitsuKiji);
@@ -345,7 +345,7 @@ namespace w
 			bool blnRet = false;
 			try
 			{
-				using (SqlConnection cn = new SqlConnection(ac.tsd))
+				using (SqlConnection cn = new SqlConnection(ac.ConnectionString2))
 				{
 					cn.Open();
 

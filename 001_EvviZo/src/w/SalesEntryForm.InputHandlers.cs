@@ -142,7 +142,7 @@ namespace w
                 query.Append((string)Res.zhw() + EscapeSqlLiteral(Conversions.ToString(hvk[(string)Res.zib()])) + (string)Res.ydw());
                 query.Append((string)Res.aunl() + Conversions.ToString(hvk[(string)Res.zhz()]));
                 query.Append((string)Res.aunm());
-                using (SqlDataAdapter adapter = new SqlDataAdapter(query.ToString(), ac.Q))
+                using (SqlDataAdapter adapter = new SqlDataAdapter(query.ToString(), ac.ConnectionString1))
                 {
                     adapter.Fill(table);
                 }
@@ -430,7 +430,7 @@ namespace w
             List<string> keys;
             try
             {
-                using (SqlConnection connection = new SqlConnection(ac.Q))
+                using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
                 {
                     connection.Open();
                     command = connection.CreateCommand();

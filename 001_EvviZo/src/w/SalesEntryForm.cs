@@ -600,7 +600,7 @@ namespace w
 		private bool wjp()
 		{
 			bool functionReturnValue = false;
-			using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.Q))
+			using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
 			{
 				cn.Open();
 				System.Data.SqlClient.SqlCommand cm = cn.CreateCommand();
@@ -853,7 +853,7 @@ namespace w
 				int saleSeq = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[(string)global::g.kk.zhz()]);
 				string saleNo = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.zib()]);
 				
-				using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.Q))
+				using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
 				{
 					cn.Open();
 					System.Data.SqlClient.SqlCommand cm = cn.CreateCommand();

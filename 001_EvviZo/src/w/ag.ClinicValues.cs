@@ -33,7 +33,7 @@ namespace w
             internal static void LoadClinicOption()
             {
                 dtOptionSetting__ = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_GENERAL, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_GENERAL, ac.ConnectionString2))
                 {
                     adapter.Fill(dtOptionSetting__);
                 }
@@ -80,7 +80,7 @@ namespace w
             internal static void υ()
             {
                 DataTable table = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CLINIC, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CLINIC, ac.ConnectionString2))
                 {
                     adapter.Fill(table);
                 }
@@ -163,7 +163,7 @@ namespace w
             internal static string[] bbcy()
             {
                 DataTable table = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_HEALTH_CENTER, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_HEALTH_CENTER, ac.ConnectionString2))
                 {
                     adapter.Fill(table);
                 }
@@ -213,7 +213,7 @@ namespace w
             internal static void bbdh()
             {
                 dtSpecAccntSetting_ = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_SETTING, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_SETTING, ac.ConnectionString2))
                 {
                     adapter.Fill(dtSpecAccntSetting_);
                 }
@@ -222,7 +222,7 @@ namespace w
             internal static void bbdi()
             {
                 dtCreditCard_ = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CREDITCARD, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CREDITCARD, ac.ConnectionString2))
                 {
                     adapter.Fill(dtCreditCard_);
                 }
@@ -231,7 +231,7 @@ namespace w
             internal static void bbdj()
             {
                 dtSpecCo_ = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_PRT_SPEC_CO, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_PRT_SPEC_CO, ac.ConnectionString2))
                 {
                     adapter.Fill(dtSpecCo_);
                 }
@@ -240,7 +240,7 @@ namespace w
             internal static void bbdk()
             {
                 dtProviso_ = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_PRT_PROVISO, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_PRT_PROVISO, ac.ConnectionString2))
                 {
                     adapter.Fill(dtProviso_);
                 }
@@ -348,7 +348,7 @@ namespace w
             internal static void bbec()
             {
                 dtPetKind = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_KIND, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_KIND, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetKind);
                 }
@@ -357,7 +357,7 @@ namespace w
             internal static void bbed()
             {
                 dtPetBreed = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_BREED, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_BREED, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetBreed);
                 }
@@ -366,7 +366,7 @@ namespace w
             internal static void bbee()
             {
                 dtPetHairColor = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_HAIR_COLOR, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_HAIR_COLOR, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetHairColor);
                 }
@@ -375,7 +375,7 @@ namespace w
             internal static void bbef()
             {
                 dtPetChara = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_CHARACTER, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_CHARACTER, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetChara);
                 }
@@ -384,7 +384,7 @@ namespace w
             internal static void bbeg()
             {
                 dtPetBuild = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_BUILD, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_BUILD, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetBuild);
                 }
@@ -393,7 +393,7 @@ namespace w
             internal static void bbeh()
             {
                 dtPetDietary = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_DIETARY, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_DIETARY, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetDietary);
                 }
@@ -402,7 +402,7 @@ namespace w
             internal static void bbei()
             {
                 dtPetFeedlot = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_FEEDLOT, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_FEEDLOT, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetFeedlot);
                 }
@@ -411,7 +411,7 @@ namespace w
             internal static void bbej()
             {
                 dtPetLikefood = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_LIKEFOOD, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_LIKEFOOD, ac.ConnectionString2))
                 {
                     adapter.Fill(dtPetLikefood);
                 }
@@ -420,7 +420,7 @@ namespace w
             internal static void bbek()
             {
                 rrs = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_EVAL, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_EVAL, ac.ConnectionString2))
                 {
                     adapter.Fill(rrs);
                 }
@@ -429,7 +429,7 @@ namespace w
             internal static void bbel()
             {
                 rrt = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_FINDING, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_FINDING, ac.ConnectionString2))
                 {
                     adapter.Fill(rrt);
                 }
@@ -493,7 +493,7 @@ namespace w
             internal static void bbex()
             {
                 rru = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS, ac.ConnectionString2))
                 {
                     adapter.Fill(rru);
                 }
@@ -502,7 +502,7 @@ namespace w
             internal static void bbey()
             {
                 rrv = new DataTable();
-                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS_PLAN, ac.tsd))
+                using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS_PLAN, ac.ConnectionString2))
                 {
                     adapter.Fill(rrv);
                 }

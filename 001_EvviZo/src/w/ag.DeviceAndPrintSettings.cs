@@ -19,7 +19,7 @@ namespace w
 
                 // The query text is the shared prefix from ypv followed by the table name; nothing
                 // filters the rows, so only the first row returned is read.
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_MOVIE, ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_MOVIE, ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -43,7 +43,7 @@ namespace w
             /// </summary>
             internal static void LoadNdTable()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_ND, ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_ND, ac.ConnectionString2))
                 {
                     ag.rrx = new System.Data.DataTable();
                     da.Fill(ag.rrx);
@@ -56,7 +56,7 @@ namespace w
             /// </summary>
             internal static void LoadReserveLabelTable()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_RESERVE_LABEL + " ORDER BY LAVEL", ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_RESERVE_LABEL + " ORDER BY LAVEL", ac.ConnectionString2))
                 {
                     ag.rrz = new System.Data.DataTable();
                     da.Fill(ag.rrz);
@@ -109,7 +109,7 @@ namespace w
             /// </summary>
             internal static void LoadSysCoordinate()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SYS_COORDINATE, ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SYS_COORDINATE, ac.ConnectionString2))
                 {
                     ag.rsb = new System.Data.DataTable();
                     da.Fill(ag.rsb);
@@ -209,7 +209,7 @@ namespace w
             {
                 if (ag.rsb == null)
                 {
-                    using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SYS_COORDINATE, ac.tsd))
+                    using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SYS_COORDINATE, ac.ConnectionString2))
                     {
                         ag.rsb = new System.Data.DataTable();
                         da.Fill(ag.rsb);
@@ -329,7 +329,7 @@ namespace w
             /// </summary>
             internal static void LoadDeadLost()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.ConnectionString2))
                 {
                     ag.rsc = new System.Data.DataTable();
                     da.Fill(ag.rsc);
@@ -341,7 +341,7 @@ namespace w
                 if (ag.rsc == null)
                 {
                     ag.rsc = new System.Data.DataTable();
-                    using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.tsd))
+                    using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.ConnectionString2))
                     {
                         da.Fill(ag.rsc);
                     }
@@ -356,7 +356,7 @@ namespace w
                 if (ag.rsc == null)
                 {
                     ag.rsc = new System.Data.DataTable();
-                    using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.tsd))
+                    using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.ConnectionString2))
                     {
                         da.Fill(ag.rsc);
                     }
@@ -371,7 +371,7 @@ namespace w
             /// </summary>
             internal static System.Data.DataTable GetDmComment1()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 1", ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 1", ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -383,7 +383,7 @@ namespace w
 
             internal static System.Data.DataTable GetDmComment2()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 2", ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 2", ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -395,7 +395,7 @@ namespace w
 
             internal static System.Data.DataTable GetDmComment4()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 4", ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 4", ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -410,7 +410,7 @@ namespace w
             /// </summary>
             internal static System.Data.DataTable GetDmCommentA()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + (string)global::g.kk.aadx(), ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + (string)global::g.kk.aadx(), ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -422,7 +422,7 @@ namespace w
 
             internal static System.Data.DataTable GetDmCommentB()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + (string)global::g.kk.aadw(), ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + (string)global::g.kk.aadw(), ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -434,7 +434,7 @@ namespace w
 
             internal static System.Data.DataTable GetDmComment7()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 7", ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 7", ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -445,7 +445,7 @@ namespace w
 
             internal static System.Data.DataTable GetDmComment8()
             {
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 8", ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DM_COMMENT + " WHERE ID = 8", ac.ConnectionString2))
                 {
                     System.Data.DataTable dt = new System.Data.DataTable();
                     da.Fill(dt);
@@ -462,7 +462,7 @@ namespace w
             {
                 System.Data.DataTable dt = new System.Data.DataTable();
 
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PRT_POS, ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PRT_POS, ac.ConnectionString2))
                 {
                     da.Fill(dt);
 
@@ -489,7 +489,7 @@ namespace w
             {
                 System.Data.DataTable dt = new System.Data.DataTable();
 
-                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PRT_POS, ac.tsd))
+                using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PRT_POS, ac.ConnectionString2))
                 {
                     da.Fill(dt);
 

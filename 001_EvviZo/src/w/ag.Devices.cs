@@ -14,7 +14,7 @@ namespace w
         private static DataRow RewriteCornerRow()
         {
             DataTable table = new DataTable();
-            using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_RW_CORNER, ac.Q))
+            using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_RW_CORNER, ac.ConnectionString1))
             {
                 adapter.Fill(table);
             }

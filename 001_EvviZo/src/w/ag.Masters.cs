@@ -64,7 +64,7 @@ namespace w
         // The start checks of the customer screen: the database answers, a query runs, a customer row reads.
         internal static void ConnectTest()
         {
-            using (SqlConnection connection = new SqlConnection(ac.Q))
+            using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
             {
                 connection.Open();
             }
@@ -72,7 +72,7 @@ namespace w
 
         internal static void QueryTest()
         {
-            using (SqlConnection connection = new SqlConnection(ac.Q))
+            using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
             {
                 SqlCommand command = new SqlCommand("SELECT 1", connection);
                 connection.Open();
@@ -83,7 +83,7 @@ namespace w
         internal static DataSet GetDataSetFromHD_TopOne()
         {
             DataSet dataSet = new DataSet();
-            using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 1 * FROM " + ac.TBL_CUSTDATA, ac.Q))
+            using (SqlDataAdapter adapter = new SqlDataAdapter("SELECT TOP 1 * FROM " + ac.TBL_CUSTDATA, ac.ConnectionString1))
             {
                 adapter.Fill(dataSet);
             }

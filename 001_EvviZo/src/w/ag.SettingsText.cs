@@ -373,7 +373,7 @@ namespace w
             bool valid = false;
             try
             {
-                SqlConnection connection = new SqlConnection(ac.Q);
+                SqlConnection connection = new SqlConnection(ac.ConnectionString1);
                 try
                 {
                     connection.Open();
@@ -557,7 +557,7 @@ namespace w
                 section = section + (string)global::g.kk.zjl();
             }
             string settings = "";
-            SqlConnection connection = new SqlConnection(ac.Q);
+            SqlConnection connection = new SqlConnection(ac.ConnectionString1);
             try
             {
                 SqlCommand command = connection.CreateCommand();
@@ -748,7 +748,7 @@ namespace w
                 section = section + (string)global::g.kk.zjl();
             }
             string settings = "";
-            SqlConnection connection = new SqlConnection(ac.Q);
+            SqlConnection connection = new SqlConnection(ac.ConnectionString1);
             try
             {
                 SqlCommand command = connection.CreateCommand();
@@ -945,7 +945,7 @@ namespace w
             rsu = new DataTable();
             try
             {
-                SqlConnection connection = new SqlConnection(ac.tsd);
+                SqlConnection connection = new SqlConnection(ac.ConnectionString2);
                 try
                 {
                     connection.Open();

@@ -129,7 +129,7 @@ namespace w
             // null, so it is loaded once and then reused.
             rsf = new DataTable();
 
-            SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.MST_GENERAL + ac.SP_SUFFIX, ac.tsd);
+            SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.MST_GENERAL + ac.SP_SUFFIX, ac.ConnectionString2);
             adapter.Fill(rsf);
         }
 
@@ -160,7 +160,7 @@ namespace w
         {
             rsg = new DataTable();
 
-            SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.we + ac.SP_SUFFIX, ac.tsd);
+            SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.we + ac.SP_SUFFIX, ac.ConnectionString2);
             adapter.Fill(rsg);
         }
 
@@ -226,7 +226,7 @@ namespace w
             rsh = new DataTable();
             try
             {
-                using (SqlConnection conn = new SqlConnection(ac.tsd))
+                using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
                 {
                     conn.Open();
                     SqlCommand comm = conn.CreateCommand();
@@ -395,7 +395,7 @@ namespace w
             rsi = new DataTable();
             try
             {
-                using (SqlConnection conn = new SqlConnection(ac.tsd))
+                using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
                 {
                     conn.Open();
                     SqlCommand comm = conn.CreateCommand();
@@ -451,7 +451,7 @@ namespace w
             if (global::w.EtcFunction.xet() == ac.ProductType.Light)
                 return false; //LIGHT edition cannot use cash drawer
 
-            using (SqlConnection conn = new SqlConnection(ac.tsd))
+            using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
             {
                 SqlCommand cmd = conn.CreateCommand();
                 try
@@ -474,7 +474,7 @@ namespace w
         {
             string ret = "";
             string portName = "";
-            using (SqlConnection conn = new SqlConnection(ac.tsd))
+            using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
             {
                 SqlCommand comm = conn.CreateCommand();
                 try
@@ -517,7 +517,7 @@ namespace w
             {
                 // Load errors are ignored here. rsj may be left empty or partly filled.
                 rsj = new DataTable();
-                SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.w8 + ac.SP_SUFFIX, ac.tsd);
+                SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.w8 + ac.SP_SUFFIX, ac.ConnectionString2);
                 adapter.Fill(rsj);
             }
             catch (Exception)
@@ -593,7 +593,7 @@ namespace w
         {
             try
             {
-                using (SqlConnection conn = new SqlConnection(ac.tsd))
+                using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
                 {
                     conn.Open();
                     SqlCommand comm = conn.CreateCommand();
@@ -632,7 +632,7 @@ namespace w
 
             try
             {
-                using (SqlConnection conn = new SqlConnection(ac.tsd))
+                using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
                 {
                     conn.Open();
                     SqlCommand comm = conn.CreateCommand();
@@ -655,7 +655,7 @@ namespace w
             string modelName = ac.MODEL;
             string serialNum = "";
 
-            using (SqlConnection conn = new SqlConnection(ac.Q))
+            using (SqlConnection conn = new SqlConnection(ac.ConnectionString1))
             {
                 SqlCommand cmd = conn.CreateCommand();
                 try

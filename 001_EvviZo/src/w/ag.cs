@@ -836,7 +836,7 @@ namespace w
             rrw = new DataTable();
 
             string sql = ac.ASTERISK + ac.MST_INS + (string)global::g.kk.aahi() + ac.MST_INS_PLAN + (string)global::g.kk.aahj();
-            using (SqlDataAdapter adp_chetes_seq = new SqlDataAdapter(sql, ac.tsd))
+            using (SqlDataAdapter adp_chetes_seq = new SqlDataAdapter(sql, ac.ConnectionString2))
             {
                 adp_chetes_seq.Fill(rrw);
             }
@@ -941,7 +941,7 @@ namespace w
                     proc_ndb = true;
 
                     // フラグOFF
-                    using (SqlConnection sqlcon = new SqlConnection(ac.tsd))
+                    using (SqlConnection sqlcon = new SqlConnection(ac.ConnectionString2))
                     {
                         sqlcon.Open();
 
@@ -1075,7 +1075,7 @@ namespace w
                     if (!(string.Compare(val_adb, "", false) == 0) && Versioned.IsNumeric(val_adb))
                     {
                         ret_val = Conversions.ToInteger(val_adb);
-                        using (sqlcon = new SqlConnection(ac.tsd))
+                        using (sqlcon = new SqlConnection(ac.ConnectionString2))
                         {
                             sqlcon.Open();
 
@@ -1158,7 +1158,7 @@ namespace w
                 using (DataTable tbl_nd = new DataTable())
                 {
                     string sql = ac.ASTERISK + ac.MST_ND;
-                    using (SqlDataAdapter adp_nd = new SqlDataAdapter(sql, ac.tsd))
+                    using (SqlDataAdapter adp_nd = new SqlDataAdapter(sql, ac.ConnectionString2))
                     {
                         adp_nd.Fill(tbl_nd);
                     }
@@ -1278,7 +1278,7 @@ namespace w
             rsa = new DataTable();
 
             string sql = Conversions.ToString(ac.ASTERISK) + ac.MST_USER_FLAG;
-            using (SqlDataAdapter adp_usr_flg = new SqlDataAdapter(sql, ac.tsd))
+            using (SqlDataAdapter adp_usr_flg = new SqlDataAdapter(sql, ac.ConnectionString2))
             {
                 adp_usr_flg.Fill(rsa);
             }

@@ -29,7 +29,7 @@ namespace App.Settings
         {
             get
             {
-                return Q;
+                return ConnectionString1;
             }
         }
 
@@ -38,7 +38,7 @@ namespace App.Settings
         {
             get
             {
-                return Q;
+                return ConnectionString1;
             }
         }
 
@@ -47,7 +47,7 @@ namespace App.Settings
         {
             get
             {
-                return Q;
+                return ConnectionString1;
             }
         }
 
@@ -124,7 +124,7 @@ namespace App.Settings
         {
             get
             {
-                return Q;
+                return ConnectionString1;
             }
         }
 

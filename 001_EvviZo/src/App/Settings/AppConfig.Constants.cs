@@ -42,14 +42,6 @@ namespace App.Settings
             }
         }
 
-        internal static string Q
-        {
-            get
-            {
-                return ConnectionString1;
-            }
-        }
-
         internal static string Shisetu_Connection
         {
             get
@@ -63,14 +55,6 @@ namespace App.Settings
             get
             {
                 return ConnectionString3;
-            }
-        }
-
-        internal static string tsd
-        {
-            get
-            {
-                return ConnectionString2;
             }
         }
 

@@ -5,7 +5,7 @@ namespace PetCrew7.Functions
     {
         internal static string TBL_CUSTDATA => global::w.ac.TBL_CUSTDATA;
 
-        internal static string Conn => global::w.ac.Q;
+        internal static string Conn => global::w.ac.ConnectionString1;
 
         internal const string TBCUSTID = "customer_id";
 
