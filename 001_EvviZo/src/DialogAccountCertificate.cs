@@ -1,4 +1,4 @@
-using SystemSetting = global::w.ag;
+using SystemSetting = global::w.ClinicSettings;
 namespace EvviZo {
     using System;
     using System.Drawing;

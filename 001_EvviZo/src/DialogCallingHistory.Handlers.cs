@@ -12,7 +12,7 @@ namespace EvviZo
 		// The constants and helpers this dialog names Common.
 		private static class Common
 		{
-			internal static int CALL_HISTORY_DISPLAY => global::w.ag.HistoryDays();
+			internal static int CALL_HISTORY_DISPLAY => global::w.ClinicSettings.HistoryDays();
 			internal static string CN_CONNECT_STRING => global::w.ac.ConnectionString1;
 			internal static string TBL_CALLHISTORY => global::w.ac.TBL_CALLHISTORY;
 			internal static string TBL_CUSTDATA => global::w.ac.TBL_CUSTDATA;
@@ -26,7 +26,7 @@ namespace EvviZo
 
 			internal static string GetClinicNo()
 			{
-				return global::w.ag.ё.GetClinicNumber();
+				return global::w.ClinicSettings.ё.GetClinicNumber();
 			}
 
 			internal static void ShowNotice(string message)

@@ -193,7 +193,7 @@ namespace EvviZo
                 }
 
                 // 入力しているΙＤの桁数がシステム設定と異なる
-                if (tbx_cust_no_new.Text.Length != ag.GetCustNoDigit())
+                if (tbx_cust_no_new.Text.Length != ClinicSettings.GetCustNoDigit())
                 {
                     lbl_warn_digit.Visible = true;
                     TabPage4.Controls.Add(lbl_warn_digit);
@@ -282,11 +282,11 @@ namespace EvviZo
             TextBox tbx = (TextBox)sender;
             // The check runs only when the entry has exactly the configured number of digits; an
             // all-zero entry is then rewritten as 1 with leading zeros.
-            if (tbx.TextLength == ag.GetCustNoDigit())
+            if (tbx.TextLength == ClinicSettings.GetCustNoDigit())
             {
                 if (Versioned.IsNumeric(tbx.Text) && Conversions.ToInteger(tbx.Text) == 0)
                 {
-                    tbx.Text = string.Format((string)global::g.kk.aboq() + ag.GetCustNoDigit().ToString() + (string)global::g.kk.abor(), 1);
+                    tbx.Text = string.Format((string)global::g.kk.aboq() + ClinicSettings.GetCustNoDigit().ToString() + (string)global::g.kk.abor(), 1);
                     tbx.SelectionStart = tbx.TextLength;
                 }
             }
@@ -298,9 +298,9 @@ namespace EvviZo
             TextBox tbx = (TextBox)sender;
             // Same rule as on Enter, applied after each keystroke, with the cursor moved to the
             // end so typing continues after the replacement.
-            if (tbx.TextLength == ag.GetCustNoDigit() && Versioned.IsNumeric(tbx.Text) && Conversions.ToInteger(tbx.Text) == 0)
+            if (tbx.TextLength == ClinicSettings.GetCustNoDigit() && Versioned.IsNumeric(tbx.Text) && Conversions.ToInteger(tbx.Text) == 0)
             {
-                string format = (string)global::g.kk.aboq() + Conversions.ToString(ag.GetCustNoDigit()) + (string)global::g.kk.abor();
+                string format = (string)global::g.kk.aboq() + Conversions.ToString(ClinicSettings.GetCustNoDigit()) + (string)global::g.kk.abor();
                 tbx.Text = string.Format(format, 1);
                 tbx.SelectionStart = tbx.TextLength;
             }

@@ -2402,7 +2402,7 @@ namespace EvviZo
 
         private void lbx_blank_customer_no_DoubleClick(object sender, EventArgs e)
         {
-            if (!global::w.ag.xjk())
+            if (!global::w.ClinicSettings.xjk())
             {
                 this.SelectBlankCustomerNo();
             }
@@ -2411,9 +2411,9 @@ namespace EvviZo
         private void CustNo_KeyUp(object sender, KeyEventArgs e)
         {
             TextBox objTarget = (TextBox) sender;
-            if ((objTarget.TextLength == global::w.ag.GetCustNoDigit()) && Versioned.IsNumeric(objTarget.Text) && (Conversions.ToInteger(objTarget.Text) == 0))
+            if ((objTarget.TextLength == global::w.ClinicSettings.GetCustNoDigit()) && Versioned.IsNumeric(objTarget.Text) && (Conversions.ToInteger(objTarget.Text) == 0))
             {
-                objTarget.Text = string.Format((string) global::g.kk.aboq() + Conversions.ToString(global::w.ag.GetCustNoDigit()) + (string) global::g.kk.abor(), 1);
+                objTarget.Text = string.Format((string) global::g.kk.aboq() + Conversions.ToString(global::w.ClinicSettings.GetCustNoDigit()) + (string) global::g.kk.abor(), 1);
                 objTarget.SelectionStart = objTarget.TextLength;
             }
         }
@@ -3036,7 +3036,7 @@ namespace EvviZo
                 if (Versioned.IsNumeric(textBox.Text))
                 {
                     long num = Conversions.ToLong(textBox.Text);
-                    text = num.ToString((string) global::g.kk.abml() + Conversions.ToString(global::w.ag.GetCustNoDigit()));
+                    text = num.ToString((string) global::g.kk.abml() + Conversions.ToString(global::w.ClinicSettings.GetCustNoDigit()));
                 }
                 else
                 {

@@ -2225,7 +2225,7 @@ namespace EvviZo
             {
                 return number;
             }
-            return number.PadLeft(global::w.ag.GetCustNoDigit(), '0');
+            return number.PadLeft(global::w.ClinicSettings.GetCustNoDigit(), '0');
         }
 
         private void ShowPage(TabPage page)

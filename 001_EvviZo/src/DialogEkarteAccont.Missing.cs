@@ -48,9 +48,9 @@ namespace EvviZo
 		// sales entry (w.SalesEntryForm.xU) read them: the spec account setting the details are drawn by, the insurances.
 		private void input_load_common_data()
 		{
-			global::w.ag.LoadSpecAccntSettingFromDB();
-			global::w.ag.LoadInsInfo();
-			global::w.ag.LoadInsPlan();
+			global::w.ClinicSettings.LoadSpecAccntSettingFromDB();
+			global::w.ClinicSettings.LoadInsInfo();
+			global::w.ClinicSettings.LoadInsPlan();
 		}
 
 		// load_retuner (Load): the karte's number and the pet's name, which the copy and the last spec hand on.

@@ -2448,7 +2448,7 @@ namespace EvviZo {
                         }
                     }
                 } else if ((Operators.CompareString(colname, (string)global::g.kk.zbx(), false) == 0)) {
-                    if ((!global::w.ag.IsUse_ByAtteingSpecDetail())) {
+                    if ((!global::w.ClinicSettings.IsUse_ByAtteingSpecDetail())) {
                         e.Style = flx.Styles[o_scheme_left_cost];
                     }
                 }

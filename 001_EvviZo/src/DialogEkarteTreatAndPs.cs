@@ -909,7 +909,7 @@ namespace EvviZo
                 dr[(string)global::g.kk.alqe()] = "";
                 dr[(string)global::g.kk.aruu()] = "";
                 dr[(string)global::g.kk.aruv()] = false;
-                dr[(string)global::g.kk.alqf()] = global::w.ag.GetInsCoverageRage(m_ConsultBasicForm.O);
+                dr[(string)global::g.kk.alqf()] = global::w.ClinicSettings.GetInsCoverageRage(m_ConsultBasicForm.O);
                 dr[(string)global::g.kk.alqg()] = "";
                 dr[(string)global::g.kk.alqh()] = "";
                 dr[(string)global::g.kk.alqi()] = "";
@@ -944,7 +944,7 @@ namespace EvviZo
                 dr[(string)global::g.kk.yxx()] = "";
                 dr[(string)global::g.kk.acpg()] = 0;
                 dr[(string)global::g.kk.almc()] = "";
-                dr[(string)global::g.kk.yxy()] = global::w.ag.i();
+                dr[(string)global::g.kk.yxy()] = global::w.ClinicSettings.i();
             }
             catch (Exception)
             {

@@ -1040,7 +1040,7 @@ namespace EvviZo
 		private void tbx_p2_cust_no_KeyUp(object sender, KeyEventArgs e)
 		{
 			TextBox textBox = (TextBox)sender;
-			if (ag.GetCustNoDigit() == 5)
+			if (ClinicSettings.GetCustNoDigit() == 5)
 			{
 				if (Operators.CompareString(textBox.Text, (string)kk.agye(), false) == 0)
 				{
@@ -1279,7 +1279,7 @@ namespace EvviZo
 			{
 				TextBox textBox2 = textBox;
 				int num = Conversions.ToInteger(textBox.Text);
-				textBox2.Text = num.ToString((string)kk.abml() + Conversions.ToString(ag.GetCustNoDigit()));
+				textBox2.Text = num.ToString((string)kk.abml() + Conversions.ToString(ClinicSettings.GetCustNoDigit()));
 			}
 		}
 

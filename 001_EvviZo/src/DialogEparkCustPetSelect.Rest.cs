@@ -62,7 +62,7 @@ namespace EvviZo
 
 		private string FormatCustNo(int no)
 		{
-			return no.ToString((string)kk.abml() + Conversions.ToString(ag.GetCustNoDigit()));
+			return no.ToString((string)kk.abml() + Conversions.ToString(ClinicSettings.GetCustNoDigit()));
 		}
 
 		// Customer numbers not yet used, from the typed start on (up to 20).
@@ -123,7 +123,7 @@ namespace EvviZo
 		private void b0(object sender, EventArgs e)
 		{
 			string text = this.tbx_p2_cust_no.Text;
-			this.lbl_p2_warn_cust_no_digit.Visible = text != "" && text.Length != ag.GetCustNoDigit();
+			this.lbl_p2_warn_cust_no_digit.Visible = text != "" && text.Length != ClinicSettings.GetCustNoDigit();
 		}
 
 		private void g(object sender, KeyEventArgs e)

@@ -16,7 +16,7 @@ namespace EvviZo
     using System.Windows.Forms;
     using AppSettingInfo = App.Settings.AppConfig;
     using CommonFunc = global::w.EtcFunction;
-    using GlobalMethod = global::w.ag;
+    using GlobalMethod = global::w.ClinicSettings;
 
     [DesignerGenerated]
     public partial class DialogEstimate : Form

@@ -1247,13 +1247,13 @@ namespace EvviZo
 				MessageBox.Show((string)kk.awue() + path + (string)kk.aemd(), (string)kk.acio(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
-			string url = global::w.ag.GetInsOnlineClameUrlPre(global::w.ac.InsuranceType.Anicom);
+			string url = global::w.ClinicSettings.GetInsOnlineClameUrlPre(global::w.ac.InsuranceType.Anicom);
 			Cursor = Cursors.WaitCursor;
 			Enabled = false;
 			Application.Idle += new EventHandler(on_application_idle);
 			proc = new Process();
 			proc.StartInfo.FileName = path;
-			proc.StartInfo.Arguments = (string)kk.xua() + url + spec_ins.code + (string)kk.aatr() + spec_ins.ins_no + (string)kk.aatr() + global::w.ac.G + (string)kk.aatr() + Conversions.ToString(global::w.ag.xjl()) + (string)kk.xua();
+			proc.StartInfo.Arguments = (string)kk.xua() + url + spec_ins.code + (string)kk.aatr() + spec_ins.ins_no + (string)kk.aatr() + global::w.ac.G + (string)kk.aatr() + Conversions.ToString(global::w.ClinicSettings.xjl()) + (string)kk.xua();
 			proc.Start();
 			proc.WaitForExit();
 			proc.Close();

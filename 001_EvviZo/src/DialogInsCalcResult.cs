@@ -84,7 +84,7 @@ namespace EvviZo
         /// Tax type and rate are read once when the dialog is built, so a change to the settings
         /// while the dialog is open does not show here.
         /// </summary>
-        private w.ag.TaxType _tax_type;
+        private w.ClinicSettings.TaxType _tax_type;
         private decimal _tax_rate;
 
         internal virtual System.Windows.Forms.Panel Panel1
@@ -570,8 +570,8 @@ namespace EvviZo
             _ins_max = 0;
             // Tax settings are fetched before InitializeComponent so they are ready by the time
             // Load runs.
-            _tax_type = w.ag.GetTaxType();
-            _tax_rate = w.ag.GetTaxRate();
+            _tax_type = w.ClinicSettings.GetTaxType();
+            _tax_rate = w.ClinicSettings.GetTaxRate();
             //This call is required by the designer.
             InitializeComponent();
             // The arguments are copied after InitializeComponent, which means designer code cannot

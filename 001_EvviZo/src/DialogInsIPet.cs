@@ -930,7 +930,7 @@ namespace EvviZo
                 dsspecins.is_use = true;
                 update_specins();
 
-                if (global::w.ag.xks())
+                if (global::w.ClinicSettings.xks())
                 {
                     global::w.EtcFunction.rqk = (string)global::g.kk.awzd();
                     global::w.EtcFunction.rql = (string)global::g.kk.agxy();
@@ -1280,7 +1280,7 @@ namespace EvviZo
 
                 p.StartInfo.FileName = f_path;
 
-                string urlWithSlash = global::w.ag.GetInsOnlineClameUrlPre(global::w.ac.InsuranceType.IPet);
+                string urlWithSlash = global::w.ClinicSettings.GetInsOnlineClameUrlPre(global::w.ac.InsuranceType.IPet);
 
                 // URL末尾の「／」について最終チェック
                 if (Operators.CompareString(urlWithSlash.Substring(urlWithSlash.Length - 1, 1), (string)global::g.kk.xpw(), false) != 0)
@@ -1292,12 +1292,12 @@ namespace EvviZo
                 // one character removed, and the birth date and search number have the separator
                 // removed, so the request carries only the remaining characters. The argument
                 // order must match the placeholders in the format string.
-                var xm = urlWithSlash + (string)global::g.kk.awyu() + string.Format((string)global::g.kk.awyv(), (string)global::g.kk.zaf(), char_set, global::w.ac.ua, dsspecins.code, global::w.ag.GetClinicTel().Replace((string)global::g.kk.yif(), ""), dsspecins.ins_no, dsspecins.bdate.Replace((string)global::g.kk.xpw(), ""), InsNoForSearch().Replace((string)global::g.kk.xpw(), ""), Conversions.ToString(dsspecins.coverage_rate));
+                var xm = urlWithSlash + (string)global::g.kk.awyu() + string.Format((string)global::g.kk.awyv(), (string)global::g.kk.zaf(), char_set, global::w.ac.ua, dsspecins.code, global::w.ClinicSettings.GetClinicTel().Replace((string)global::g.kk.yif(), ""), dsspecins.ins_no, dsspecins.bdate.Replace((string)global::g.kk.xpw(), ""), InsNoForSearch().Replace((string)global::g.kk.xpw(), ""), Conversions.ToString(dsspecins.coverage_rate));
                 // The request, the result file name and one more value are passed as a single
                 // argument string with fixed separators. The connector writes its result to the
                 // file named here, and ChangeApprovalNO later reads that file from the program
                 // folder.
-                p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ag.xjl()) + (string)global::g.kk.xua();
+                p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ClinicSettings.xjl()) + (string)global::g.kk.xua();
                 p.Start();
                 // Blocks the UI thread until the connector exits. There is no timeout, so a hung
                 // tool freezes the dialog.
@@ -1584,7 +1584,7 @@ namespace EvviZo
                     Enabled = false;
                     Application.Idle += new EventHandler(DoInpatientSpecInsOnlineCode_Idle);
 
-                    string clinic_code = global::w.ag.GetInsClinicCode_IPet();
+                    string clinic_code = global::w.ClinicSettings.GetInsClinicCode_IPet();
 
                     string lastOnlineCode;
                     // DBNull columns become empty strings, so the request contains an empty field
@@ -1604,7 +1604,7 @@ namespace EvviZo
 
                     p.StartInfo.FileName = c_path;
 
-                    string urlWithSlash = global::w.ag.GetInsOnlineClameUrlPre(global::w.ac.InsuranceType.IPet);
+                    string urlWithSlash = global::w.ClinicSettings.GetInsOnlineClameUrlPre(global::w.ac.InsuranceType.IPet);
 
                     // URL末尾の「／」について最終チェック
                     if (Operators.CompareString(urlWithSlash.Substring(urlWithSlash.Length - 1, 1), (string)global::g.kk.xpw(), false) != 0)
@@ -1615,8 +1615,8 @@ namespace EvviZo
                     // The placeholders are filled in the same order as in register_specins, but
                     // with different values, so the connector receives the row's data in those
                     // positions.
-                    var xm = urlWithSlash + (string)global::g.kk.awyu() + string.Format((string)global::g.kk.awyv(), (string)global::g.kk.zaf(), char_set, global::w.ac.ua, clinic_code, global::w.ag.GetClinicTel().Replace((string)global::g.kk.yif(), ""), lastOnlineCode, url.Replace((string)global::g.kk.xpw(), ""), InsNoForSearch().Replace((string)global::g.kk.xpw(), ""), row_value);
-                    p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ag.xjl()) + (string)global::g.kk.xua();
+                    var xm = urlWithSlash + (string)global::g.kk.awyu() + string.Format((string)global::g.kk.awyv(), (string)global::g.kk.zaf(), char_set, global::w.ac.ua, clinic_code, global::w.ClinicSettings.GetClinicTel().Replace((string)global::g.kk.yif(), ""), lastOnlineCode, url.Replace((string)global::g.kk.xpw(), ""), InsNoForSearch().Replace((string)global::g.kk.xpw(), ""), row_value);
+                    p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ClinicSettings.xjl()) + (string)global::g.kk.xua();
 
                     p.Start();
                     p.WaitForExit();

@@ -10,7 +10,7 @@ using Microsoft.VisualBasic.CompilerServices;
 using App.Settings;
 using g;
 using DisplayOptions = w.PetRecord;
-using MasterDataCache = w.ag;
+using MasterDataCache = w.ClinicSettings;
 
 namespace EvviZo
 {

@@ -1991,7 +1991,7 @@ namespace EvviZo
 			this.lbl_tcard_warn_pet_id_dupe.Visible = false;
 			this.cbbx_sex.Items.AddRange(new object[] { "不明", "オス", "メス", "オス（去勢）", "メス（避妊）" });
 			this.cbbx_dead.Items.AddRange(new object[] { "", "死亡", "行方不明" });
-			this.cbbx_kind.Items.AddRange(global::w.ag.GetPetKindNameList().ToArray());
+			this.cbbx_kind.Items.AddRange(global::w.ClinicSettings.GetPetKindNameList().ToArray());
 			if (this.m_edit_index >= 0 && this.m_edit_index < this.m_pets.Count)
 			{
 				global::w.PetRecord pet = this.m_pets[this.m_edit_index];
@@ -2198,9 +2198,9 @@ namespace EvviZo
 		private void cbbx_kind_TextChanged(object sender, EventArgs e)
 		{
 			this.cbbx_breed.Items.Clear();
-			this.cbbx_breed.Items.AddRange(global::w.ag.GetPetBreedList(this.cbbx_kind.Text).ToArray());
+			this.cbbx_breed.Items.AddRange(global::w.ClinicSettings.GetPetBreedList(this.cbbx_kind.Text).ToArray());
 			this.cbbx_haircolor.Items.Clear();
-			this.cbbx_haircolor.Items.AddRange(global::w.ag.GetPetHairColorList(this.cbbx_kind.Text).ToArray());
+			this.cbbx_haircolor.Items.AddRange(global::w.ClinicSettings.GetPetHairColorList(this.cbbx_kind.Text).ToArray());
 		}
 
 		private void cbbx_sex_SelectedIndexChanged(object sender, EventArgs e)

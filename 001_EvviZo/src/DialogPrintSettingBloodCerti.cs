@@ -624,12 +624,12 @@ namespace EvviZo
 			cbbxAttending.Items.Clear();
 			if (isAttending)
 			{
-				cbbxAttending.Items.AddRange(ag.w());
+				cbbxAttending.Items.AddRange(ClinicSettings.w());
 			}
 			else
 			{
-				cbbxAttending.Items.Add(ag.GetDirector());
-				cbbxAttending.Items.AddRange(ag.GetVeterinarys());
+				cbbxAttending.Items.Add(ClinicSettings.GetDirector());
+				cbbxAttending.Items.AddRange(ClinicSettings.GetVeterinarys());
 			}
 		}
 

@@ -675,7 +675,7 @@ namespace EvviZo
 				field2.Height *= num;
 				detail.Fields[(string)kk.allf()].Left = this.ToTwip(this.settingRow[(string)kk.allh()]);
 				detail.Fields[(string)kk.allf()].Top = this.ToTwip(this.settingRow[(string)kk.alli()]);
-				detail.Fields[(string)kk.allf()].Picture = global::w.ag.GetClinicLogo();
+				detail.Fields[(string)kk.allf()].Picture = global::w.ClinicSettings.GetClinicLogo();
 			}
 			else
 			{

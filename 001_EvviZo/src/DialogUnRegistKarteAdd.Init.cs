@@ -171,7 +171,7 @@ namespace EvviZo
 		{
 			lbl_warn_custnamesize.Visible = false;
 			lbl_warn_petnamesize.Visible = false;
-			cbbx_kind.Items.AddRange(global::w.ag.GetPetKindNameList().ToArray());
+			cbbx_kind.Items.AddRange(global::w.ClinicSettings.GetPetKindNameList().ToArray());
 		}
 
 		// The owner's family and first name together fit the customer name column.

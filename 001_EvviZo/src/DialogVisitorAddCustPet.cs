@@ -9,7 +9,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace EvviZo
 {
-    using w = global::w.ag;
+    using w = global::w.ClinicSettings;
     using g = PetCrew7.Functions.Constants;
     public partial class DialogVisitorAddCustPet : Form
     {

@@ -2,7 +2,7 @@ using System;
 using System.Data;
 using System.Data.SqlClient;
 using System.Windows.Forms;
-using Class_Customer = global::w.ag;
+using Class_Customer = global::w.ClinicSettings;
 using Class_Mmi = global::w.ac;
 
 namespace EvviZo

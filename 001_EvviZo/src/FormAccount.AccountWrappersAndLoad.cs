@@ -1167,30 +1167,30 @@ namespace EvviZo
         private void LoadMasterData()
         {
             // Clinic data is the first thing read in the load sequence.
-            global::w.ag.LoadClinicDataFromDB();
-            global::w.ag.rsz();
-            global::w.ag.rta();
-            global::w.ag.J();
+            global::w.ClinicSettings.LoadClinicDataFromDB();
+            global::w.ClinicSettings.rsz();
+            global::w.ClinicSettings.rta();
+            global::w.ClinicSettings.J();
             // The fee table is loaded before the category table, and both are loaded before woa().
             LoadRyokinMaster();
             LoadRyokinCategoryMaster();
             woa();
-            global::w.ag.LoadSpecAccntSettingFromDB();
-            global::w.ag.LoadCreditCardFromDB();
-            global::w.ag.LoadSpecCoFromDB();
-            global::w.ag.LoadProvisoFromDB();
-            global::w.ag.LoadInsInfo();
-            global::w.ag.LoadInsPlan();
-            global::w.ag.O();
+            global::w.ClinicSettings.LoadSpecAccntSettingFromDB();
+            global::w.ClinicSettings.LoadCreditCardFromDB();
+            global::w.ClinicSettings.LoadSpecCoFromDB();
+            global::w.ClinicSettings.LoadProvisoFromDB();
+            global::w.ClinicSettings.LoadInsInfo();
+            global::w.ClinicSettings.LoadInsPlan();
+            global::w.ClinicSettings.O();
             global::w.EtcFunction.c();
-            global::w.ag.L();
+            global::w.ClinicSettings.L();
             wmv();
             // LoadInsInfo and LoadInsPlan run a second time here, after wmv(). The second run
             // gives the later calls the state as it stands after wmv().
-            global::w.ag.LoadInsInfo();
-            global::w.ag.LoadInsPlan();
-            global::w.ag.W();
-            global::w.ag.xkv();
+            global::w.ClinicSettings.LoadInsInfo();
+            global::w.ClinicSettings.LoadInsPlan();
+            global::w.ClinicSettings.W();
+            global::w.ClinicSettings.xkv();
         }
 
         private void FormAccount_Load(object sender, EventArgs e)

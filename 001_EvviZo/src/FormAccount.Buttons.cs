@@ -48,7 +48,7 @@ namespace EvviZo
 		// customer number (Accessors.SetPetId swaps it for the stored pet before the account is read).
 		private void btn_unregist_Click(object sender, EventArgs e)
 		{
-			RefreshSpecData(string.Format((string)global::g.kk.aboq() + Conversions.ToString(global::w.ag.GetCustNoDigit()) + (string)global::g.kk.abor(), 0) + (string)global::g.kk.arvy());
+			RefreshSpecData(string.Format((string)global::g.kk.aboq() + Conversions.ToString(global::w.ClinicSettings.GetCustNoDigit()) + (string)global::g.kk.abor(), 0) + (string)global::g.kk.arvy());
 		}
 
 		// ポイント

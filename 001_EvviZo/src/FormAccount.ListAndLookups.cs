@@ -73,7 +73,7 @@ namespace EvviZo
 					}
 					else if (Operators.CompareString(name, (string)global::g.kk.zbx(), false) == 0)
 					{
-						if (!global::w.ag.IsUse_ByAtteingSpecDetail())
+						if (!global::w.ClinicSettings.IsUse_ByAtteingSpecDetail())
 						{
 							e.Style = c1FlexGrid.Styles[krw];
 						}
@@ -423,7 +423,7 @@ namespace EvviZo
 			// blank approval, visit and diagnosis fields. coverage_rate_fromweb starts equal to
 			// coverage_rate.
 			global::w.ac.DataSet_SpecIns result = default(global::w.ac.DataSet_SpecIns);
-			result.code = global::w.ag.GetInsClinicCodeFromPlancode(kub.O);
+			result.code = global::w.ClinicSettings.GetInsClinicCodeFromPlancode(kub.O);
 			result.ins_no = kub.L;
 			result.bdate = kub.F.Replace((string)global::g.kk.xpw(), "");
 			result.spec_id = -1;
@@ -435,11 +435,11 @@ namespace EvviZo
 			result.page_no = pageNo;
 			result.ins_plancode = kub.O;
 			result.is_use = false;
-			result.ins_corpname = global::w.ag.y(kub.O);
-			result.ins_planname = global::w.ag.rsy(kub.O);
+			result.ins_corpname = global::w.ClinicSettings.y(kub.O);
+			result.ins_planname = global::w.ClinicSettings.rsy(kub.O);
 			result.approval_no = "";
 			result.approval_dtime = "";
-			result.coverage_rate = global::w.ag.GetInsCoverageRage(kub.O);
+			result.coverage_rate = global::w.ClinicSettings.GetInsCoverageRage(kub.O);
 			result.outpatient_date = "";
 			result.inpatient_date = "";
 			result.discharge_date = "";
@@ -661,26 +661,26 @@ namespace EvviZo
 				{
 					// With InTax, or with a tax type not listed, one helper is used. OutTax and
 					// Free share the other helper. A tax type not listed leaves the result at 0.
-					switch (global::w.ag.GetTaxType())
+					switch (global::w.ClinicSettings.GetTaxType())
 					{
-						case global::w.ag.TaxType.InTax:
+						case global::w.ClinicSettings.TaxType.InTax:
 							num = wlz();
 							break;
-						case global::w.ag.TaxType.OutTax:
-						case global::w.ag.TaxType.Free:
+						case global::w.ClinicSettings.TaxType.OutTax:
+						case global::w.ClinicSettings.TaxType.Free:
 							num = woq();
 							break;
 					}
 				}
 				else if (Operators.CompareString(text2, (string)global::g.kk.yhi(), false) == 0)
 				{
-					switch (global::w.ag.GetTaxType())
+					switch (global::w.ClinicSettings.GetTaxType())
 					{
-						case global::w.ag.TaxType.InTax:
+						case global::w.ClinicSettings.TaxType.InTax:
 							num = wor();
 							break;
-						case global::w.ag.TaxType.OutTax:
-						case global::w.ag.TaxType.Free:
+						case global::w.ClinicSettings.TaxType.OutTax:
+						case global::w.ClinicSettings.TaxType.Free:
 							num = G();
 							break;
 					}
@@ -698,7 +698,7 @@ namespace EvviZo
 		/// setting for that type. Convert.ToInt32 throws OverflowException when the rounded value
 		/// does not fit in an int.
 		/// </summary>
-		internal int RoundAmount(decimal amount, global::w.ag.TaxType taxType)
+		internal int RoundAmount(decimal amount, global::w.ClinicSettings.TaxType taxType)
 		{
 			int result;
 			// A zero amount returns 0 before any rounding setting is read. A tax type other than
@@ -713,45 +713,45 @@ namespace EvviZo
 				int num = 0;
 				switch (taxType)
 				{
-					case global::w.ag.TaxType.InTax:
-						switch (global::w.ag.GetRoundTypeByInTax())
+					case global::w.ClinicSettings.TaxType.InTax:
+						switch (global::w.ClinicSettings.GetRoundTypeByInTax())
 						{
-							case global::w.ag.RoundTypeByInTax.Round:
+							case global::w.ClinicSettings.RoundTypeByInTax.Round:
 								// MidpointRounding.AwayFromZero makes 12.5 give 13. The default
 								// banker's rounding would give 12.
 								num = System.Convert.ToInt32(System.Math.Round(amount, 0, MidpointRounding.AwayFromZero));
 								break;
-							case global::w.ag.RoundTypeByInTax.RoundUp:
+							case global::w.ClinicSettings.RoundTypeByInTax.RoundUp:
 								num = System.Convert.ToInt32(System.Math.Ceiling(amount));
 								break;
-							case global::w.ag.RoundTypeByInTax.RoundDown:
+							case global::w.ClinicSettings.RoundTypeByInTax.RoundDown:
 								// Conversion.Fix truncates toward zero, so 12.9 gives 12 and -12.9
 								// gives -12, unlike Math.Floor.
 								num = System.Convert.ToInt32(Microsoft.VisualBasic.Conversion.Fix(amount));
 								break;
 						}
 						break;
-					case global::w.ag.TaxType.OutTax:
-						switch (global::w.ag.GetRoundTypeByOutTax())
+					case global::w.ClinicSettings.TaxType.OutTax:
+						switch (global::w.ClinicSettings.GetRoundTypeByOutTax())
 						{
-							case global::w.ag.RoundTypeByOutTax.Round_Ten:
+							case global::w.ClinicSettings.RoundTypeByOutTax.Round_Ten:
 								// Round_Ten rounds to the nearest ten with halves away from zero.
 								// Example: 1235 becomes 123.5, rounds to 124, result 1240; 1234
 								// gives 1230.
 								num = System.Convert.ToInt32(decimal.Multiply(System.Math.Round(decimal.Divide(amount, new decimal(10L)), 0, MidpointRounding.AwayFromZero), new decimal(10L)));
 								break;
-							case global::w.ag.RoundTypeByOutTax.RoundDown_Ten:
+							case global::w.ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
 								// RoundDown_Ten truncates toward zero to a multiple of ten.
 								// Example: 1239 gives 1230, and -1239 gives -1230, not -1240.
 								num = System.Convert.ToInt32(decimal.Multiply(Microsoft.VisualBasic.Conversion.Fix(decimal.Divide(amount, new decimal(10L))), new decimal(10L)));
 								break;
-							case global::w.ag.RoundTypeByOutTax.Round_One:
+							case global::w.ClinicSettings.RoundTypeByOutTax.Round_One:
 								num = System.Convert.ToInt32(System.Math.Round(amount, 0, MidpointRounding.AwayFromZero));
 								break;
-							case global::w.ag.RoundTypeByOutTax.RoundDown_One:
+							case global::w.ClinicSettings.RoundTypeByOutTax.RoundDown_One:
 								num = System.Convert.ToInt32(Microsoft.VisualBasic.Conversion.Fix(amount));
 								break;
-							case global::w.ag.RoundTypeByOutTax.FiveRound:
+							case global::w.ClinicSettings.RoundTypeByOutTax.FiveRound:
 								// FiveRound splits the amount into its tens part and its
 								// remainder, and keeps only whole fives of the remainder, so the
 								// result always ends in 0 or 5. Example: 1237 gives tens part

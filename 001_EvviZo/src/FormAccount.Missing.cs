@@ -841,15 +841,15 @@ namespace EvviZo
 		/// </summary>
 		internal static decimal woo(decimal tax)
 		{
-			switch (global::w.ag.GetRoundTypeByOutTax())
+			switch (global::w.ClinicSettings.GetRoundTypeByOutTax())
 			{
-				case global::w.ag.RoundTypeByOutTax.Round_Ten:
+				case global::w.ClinicSettings.RoundTypeByOutTax.Round_Ten:
 					return Math.Round(tax / 10m, MidpointRounding.AwayFromZero) * 10m;
-				case global::w.ag.RoundTypeByOutTax.RoundDown_Ten:
+				case global::w.ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
 					return Math.Floor(tax / 10m) * 10m;
-				case global::w.ag.RoundTypeByOutTax.RoundDown_One:
+				case global::w.ClinicSettings.RoundTypeByOutTax.RoundDown_One:
 					return Math.Floor(tax);
-				case global::w.ag.RoundTypeByOutTax.FiveRound:
+				case global::w.ClinicSettings.RoundTypeByOutTax.FiveRound:
 					return Math.Ceiling(tax - 0.5m);
 				default:
 					return Math.Round(tax, MidpointRounding.AwayFromZero);

@@ -16,33 +16,33 @@ namespace EvviZo
         internal static decimal RoundByOutTax(decimal Target)
         {
             decimal result = 0m;
-            switch (w.ag.GetRoundTypeByOutTax())
+            switch (w.ClinicSettings.GetRoundTypeByOutTax())
             {
-                case w.ag.RoundTypeByOutTax.Round_Ten:
+                case w.ClinicSettings.RoundTypeByOutTax.Round_Ten:
                     {
                         result = System.Math.Round(Target / 10m, 0, MidpointRounding.AwayFromZero) * 10m;
                         break;
                     }
 
-                case w.ag.RoundTypeByOutTax.RoundDown_Ten:
+                case w.ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
                     {
                         result = decimal.Truncate(Target / 10m) * 10m;
                         break;
                     }
 
-                case w.ag.RoundTypeByOutTax.Round_One:
+                case w.ClinicSettings.RoundTypeByOutTax.Round_One:
                     {
                         result = System.Math.Round(Target, 0, MidpointRounding.AwayFromZero);
                         break;
                     }
 
-                case w.ag.RoundTypeByOutTax.RoundDown_One:
+                case w.ClinicSettings.RoundTypeByOutTax.RoundDown_One:
                     {
                         result = decimal.Truncate(Target);
                         break;
                     }
 
-                case w.ag.RoundTypeByOutTax.FiveRound:
+                case w.ClinicSettings.RoundTypeByOutTax.FiveRound:
                     {
                         if (Target != 0m)
                         {
@@ -511,7 +511,7 @@ namespace EvviZo
             {
                 case var a4 when a4 == (string)w.ac.A4PORT:
                     {
-                        PointF PPointA4 = w.ag.GetPrintAjust_SpecAndReceiptA4();
+                        PointF PPointA4 = w.ClinicSettings.GetPrintAjust_SpecAndReceiptA4();
                         PrintMarg.Left_mm = (210d - sp_Total / 56.7) / 2d + PPointA4.X;
                         if (PrintMarg.Left_mm < 0d)
                             PrintMarg.Left_mm = 0d;
@@ -525,7 +525,7 @@ namespace EvviZo
 
                 case var b5b6 when b5b6 == (string)w.ac.B5PORT || b5b6 == (string)w.ac.B6LAND:
                     {
-                        PointF PPointB5 = w.ag.GetPrintAjust_SpecAndReceiptB5B6();
+                        PointF PPointB5 = w.ClinicSettings.GetPrintAjust_SpecAndReceiptB5B6();
                         PrintMarg.Left_mm = (182d - sp_Total / 56.7) / 2d + PPointB5.X;
                         if (PrintMarg.Left_mm < 0d)
                             PrintMarg.Left_mm = 0d;
@@ -705,7 +705,7 @@ namespace EvviZo
 
         private void sReceiptAdjust(ref C1.C1Report.C1Report rpt)
         {
-            Color CLR_Sansyou = w.ag.xja();
+            Color CLR_Sansyou = w.ClinicSettings.xja();
             var fields = rpt.Fields;
             fields[(string)g.kk.almn()].Visible = false;
             fields[(string)g.kk.almo()].Visible = false;

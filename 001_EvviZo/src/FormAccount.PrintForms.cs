@@ -204,7 +204,7 @@ namespace EvviZo
             {
                 global::w.EtcFunction.ShowNotice((string)g.kk.arxr());
             }
-            else if (global::w.ag.xkq())
+            else if (global::w.ClinicSettings.xkq())
             {
                 global::w.EtcFunction.ShowNotice((string)g.kk.arxk());
             }
@@ -231,7 +231,7 @@ namespace EvviZo
             var report_size = new System.Drawing.SizeF((float)(report_width_ / 56.7), (float)(report_height_ / 56.7));
 
             //印刷位置の調整値を取得
-            var def_ = global::w.ag.GetPrintAjust_SpecAndReceiptB5B6();
+            var def_ = global::w.ClinicSettings.GetPrintAjust_SpecAndReceiptB5B6();
 
             // 56.7 converts the report's twips to millimetres (1440 twips per inch / 25.4 mm). For
             // example, a layout width of 8505 twips gives 150 mm.
@@ -646,7 +646,7 @@ namespace EvviZo
                 var _after_fee = ktc.ToString((string)g.kk.yie());
                 var _fee = "";
 
-                if (global::w.ag.xkq())
+                if (global::w.ClinicSettings.xkq())
                 {
                     _fee = ((string)g.kk.arvw()).PadRight(20 - _after_fee.Length) + _after_fee;
                 }

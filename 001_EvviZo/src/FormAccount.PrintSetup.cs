@@ -20,7 +20,7 @@ namespace EvviZo
 
         private void SetAmountFields(ref C1Report report, w.SpecSheetData account)
         {
-            Color highlight = ag.xja();
+            Color highlight = ClinicSettings.xja();
             C1.C1Report.FieldCollection fields = report.Fields;
             fields[(string)kk.almn()].Visible = false;
             fields[(string)kk.almo()].Visible = false;
@@ -76,7 +76,7 @@ namespace EvviZo
         private void SetDetailScript(C1Report report, bool withExtra)
         {
             string text = "";
-            Color foreColor = ag.xja();
+            Color foreColor = ClinicSettings.xja();
             string text2 = text;
             string text3 = (string)kk.armv();
             string[] array = new string[7];
@@ -121,7 +121,7 @@ namespace EvviZo
         private void SetSimpleDetailScript(C1Report report)
         {
             string text = "";
-            Color foreColor = ag.xja();
+            Color foreColor = ClinicSettings.xja();
             string text2 = text;
             string text3 = (string)kk.arqs();
             string[] array = new string[7];
@@ -590,49 +590,49 @@ namespace EvviZo
             {
                 checked
                 {
-                    int num = Convert.ToInt32(ag.GetTaxRate() * 100m);
+                    int num = Convert.ToInt32(ClinicSettings.GetTaxRate() * 100m);
                     string text = "";
-                    switch (ag.GetTaxType())
+                    switch (ClinicSettings.GetTaxType())
                     {
-                        case ag.TaxType.InTax:
+                        case ClinicSettings.TaxType.InTax:
                             text = (string)kk.aakh();
                             break;
-                        case ag.TaxType.OutTax:
+                        case ClinicSettings.TaxType.OutTax:
                             text = (string)kk.aaki();
                             break;
-                        case ag.TaxType.Free:
+                        case ClinicSettings.TaxType.Free:
                             text = (string)kk.aakj();
                             break;
                     }
                     int num2 = 0;
-                    switch (ag.GetRoundTypeByInTax())
+                    switch (ClinicSettings.GetRoundTypeByInTax())
                     {
-                        case ag.RoundTypeByInTax.Round:
+                        case ClinicSettings.RoundTypeByInTax.Round:
                             num2 = 0;
                             break;
-                        case ag.RoundTypeByInTax.RoundUp:
+                        case ClinicSettings.RoundTypeByInTax.RoundUp:
                             num2 = 1;
                             break;
-                        case ag.RoundTypeByInTax.RoundDown:
+                        case ClinicSettings.RoundTypeByInTax.RoundDown:
                             num2 = 2;
                             break;
                     }
                     int num3 = 0;
-                    switch (ag.GetRoundTypeByOutTax())
+                    switch (ClinicSettings.GetRoundTypeByOutTax())
                     {
-                        case ag.RoundTypeByOutTax.Round_Ten:
+                        case ClinicSettings.RoundTypeByOutTax.Round_Ten:
                             num3 = 0;
                             break;
-                        case ag.RoundTypeByOutTax.RoundDown_Ten:
+                        case ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
                             num3 = 1;
                             break;
-                        case ag.RoundTypeByOutTax.Round_One:
+                        case ClinicSettings.RoundTypeByOutTax.Round_One:
                             num3 = 2;
                             break;
-                        case ag.RoundTypeByOutTax.RoundDown_One:
+                        case ClinicSettings.RoundTypeByOutTax.RoundDown_One:
                             num3 = 3;
                             break;
-                        case ag.RoundTypeByOutTax.FiveRound:
+                        case ClinicSettings.RoundTypeByOutTax.FiveRound:
                             num3 = 4;
                             break;
                     }

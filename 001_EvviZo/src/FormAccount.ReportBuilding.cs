@@ -14,7 +14,7 @@ using System.Reflection;
 using System.Runtime.InteropServices;
 using System.Text;
 using System.Windows.Forms;
-using cls_Glb = global::w.ag;
+using cls_Glb = global::w.ClinicSettings;
 
 namespace EvviZo
 {

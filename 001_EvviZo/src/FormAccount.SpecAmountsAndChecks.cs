@@ -7,7 +7,7 @@ namespace EvviZo
 	{
 		private void SetupReportTotalFields(ref C1.C1Report.C1Report report)
 		{
-			System.Drawing.Color highlightColor = global::w.ag.xja();
+			System.Drawing.Color highlightColor = global::w.ClinicSettings.xja();
 			C1.C1Report.FieldCollection fields = report.Fields;
 			fields[(string)global::g.kk.almn()].Visible = true;
 			fields[(string)global::g.kk.almo()].Visible = true;
@@ -37,10 +37,10 @@ namespace EvviZo
 			}
 			fields[(string)global::g.kk.almo()].ForeColor = highlightColor;
 			fields[(string)global::g.kk.almr()].Value = ksq.ToString((string)global::g.kk.yie());
-			switch (global::w.ag.GetDispTypeTotalPrice())
+			switch (global::w.ClinicSettings.GetDispTypeTotalPrice())
 			{
 				case 0:
-					fields[(string)global::g.kk.alms()].Value = global::g.kk.ydb() + decimal.Multiply(global::w.ag.GetTaxRate(), 100m).ToString((string)global::g.kk.yfx()) + global::g.kk.alng();
+					fields[(string)global::g.kk.alms()].Value = global::g.kk.ydb() + decimal.Multiply(global::w.ClinicSettings.GetTaxRate(), 100m).ToString((string)global::g.kk.yfx()) + global::g.kk.alng();
 					break;
 				case 1:
 					fields[(string)global::g.kk.alms()].Value = global::g.kk.alnh() + ksr.ToString((string)global::g.kk.yie()) + global::g.kk.ycw();
@@ -52,7 +52,7 @@ namespace EvviZo
 		}
 		private void SetupReportReceiptFields(ref C1.C1Report.C1Report report)
 		{
-			System.Drawing.Color highlightColor = global::w.ag.xja();
+			System.Drawing.Color highlightColor = global::w.ClinicSettings.xja();
 			C1.C1Report.FieldCollection fields = report.Fields;
 			fields[(string)global::g.kk.almn()].Visible = false;
 			fields[(string)global::g.kk.almo()].Visible = false;
@@ -148,7 +148,7 @@ namespace EvviZo
 			bool discountable = Conversions.ToBoolean(row[(string)global::g.kk.yhe()]);
 			bool excluded = Conversions.ToBoolean(row[(string)global::g.kk.yhb()]);
 			string staffName;
-			if(global::w.ag.IsUse_ByAtteingSpecDetail())
+			if(global::w.ClinicSettings.IsUse_ByAtteingSpecDetail())
 			{
 				staffName = Conversions.ToString(row[(string)global::g.kk.zcb()]);
 			}
@@ -284,20 +284,20 @@ namespace EvviZo
 				}
 			}
 			string planPrefix;
-			if(global::w.ag.GetTaxType() == global::w.ag.TaxType.OutTax)
+			if(global::w.ClinicSettings.GetTaxType() == global::w.ClinicSettings.TaxType.OutTax)
 			{
 				if(kuf.ins_plancode != null && kuf.ins_plancode.Length > 1)
 				{
 					planPrefix = kuf.ins_plancode.Substring(0, 1);
 					if(Operators.CompareString(planPrefix, (string)global::g.kk.yhg(), false) == 0 || Operators.CompareString(planPrefix, (string)global::g.kk.yhh(), false) == 0)
 					{
-						sum = Conversion.Fix(decimal.Multiply(sum, decimal.Add(1m, global::w.ag.GetTaxRate())));
+						sum = Conversion.Fix(decimal.Multiply(sum, decimal.Add(1m, global::w.ClinicSettings.GetTaxRate())));
 					}
 					else
 					{
 						if(Operators.CompareString(planPrefix, (string)global::g.kk.yhi(), false) == 0)
 						{
-							sum = decimal.Add(Math.Round(sum, System.MidpointRounding.AwayFromZero), woo(decimal.Multiply(sum, global::w.ag.GetTaxRate())));
+							sum = decimal.Add(Math.Round(sum, System.MidpointRounding.AwayFromZero), woo(decimal.Multiply(sum, global::w.ClinicSettings.GetTaxRate())));
 						}
 					}
 				}

@@ -387,11 +387,11 @@ namespace EvviZo
 					result = false;
 					break;
 				default:
-					if (global::w.ag.xjs() && !global::w.ag.xka())
+					if (global::w.ClinicSettings.xjs() && !global::w.ClinicSettings.xka())
 					{
 						result = false;
 					}
-					else if (global::w.ag.xjk())
+					else if (global::w.ClinicSettings.xjk())
 					{
 						result = false;
 					}
@@ -637,7 +637,7 @@ namespace EvviZo
 		/// <param name="account">???</param>
 		private void a(C1.C1Report.C1Report report, w.SpecSheetData account)
 		{
-			Color RedColor = global::w.ag.xja();
+			Color RedColor = global::w.ClinicSettings.xja();
 			C1.C1Report.FieldCollection tmp = report.Fields;
 			tmp[(string)ks.almn()].Visible = false;
 			tmp[(string)ks.almo()].Visible = false;
@@ -702,7 +702,7 @@ namespace EvviZo
 		/// <param name="account">???</param>
 		private void a(ref C1.C1Report.C1Report report, w.SpecSheetData account)
 		{
-			Color RedColor = global::w.ag.xja();
+			Color RedColor = global::w.ClinicSettings.xja();
 			C1.C1Report.FieldCollection tmp = report.Fields;
 			//????
 			tmp[(string)ks.almn()].Visible = true;
@@ -739,11 +739,11 @@ namespace EvviZo
 			tmp[(string)ks.almr()].Text = account.soq.ToString((string)ks.yie());
 			//??
 
-			switch (global::w.ag.GetDispTypeTotalPrice())
+			switch (global::w.ClinicSettings.GetDispTypeTotalPrice())
 			{
 				case 0:
 					//??????????0:??³????? 10%(?è∑??)
-					tmp[(string)ks.alms()].Text = ks.ydb() + decimal.Multiply(global::w.ag.GetTaxRate(), new decimal(100L)).ToString((string)ks.yfx()) + ks.alng();
+					tmp[(string)ks.alms()].Text = ks.ydb() + decimal.Multiply(global::w.ClinicSettings.GetTaxRate(), new decimal(100L)).ToString((string)ks.yfx()) + ks.alng();
 					break;
 				case 1:
 					//??????????1:???(????????Σ??????????)

@@ -11,7 +11,7 @@ namespace EvviZo
 		{
 			string result = "";
 			char[] flagChars = flags.ToCharArray();
-			var findingNames = global::w.ag.GetBloodFindingList();
+			var findingNames = global::w.ClinicSettings.GetBloodFindingList();
 			int start = 0;
 			int last = flagChars.Length - 1;
 			int index = start;

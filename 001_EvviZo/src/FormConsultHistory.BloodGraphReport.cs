@@ -211,7 +211,7 @@ namespace EvviZo
 
 		private void a(int left, int top, int width, int height, string title, bool grayed = false)
 		{
-			var useControlColor = global::w.ag.a((string)global::g.kk.aaiz())[0] == 1;
+			var useControlColor = global::w.ClinicSettings.a((string)global::g.kk.aaiz())[0] == 1;
 			var controlColor = global::System.Drawing.SystemColors.Control;
 			var gradient = new global::C1.C1Report.CustomFields.Gradient();
 
@@ -437,7 +437,7 @@ namespace EvviZo
 
 		private void o(string consultDay = null)
 		{
-			string FOLDER_PATH_FCR_OUTPUT = global::w.ag.GetFcrEKarteOutputPath();
+			string FOLDER_PATH_FCR_OUTPUT = global::w.ClinicSettings.GetFcrEKarteOutputPath();
 
 			if (!global::System.IO.Directory.Exists(FOLDER_PATH_FCR_OUTPUT))
 			{
@@ -447,7 +447,7 @@ namespace EvviZo
 			}
 
 			var time = mta.aao;
-			if (!global::w.ag.xiq())
+			if (!global::w.ClinicSettings.xiq())
 			{
 				int hNum, mNum;
 

@@ -381,7 +381,7 @@ namespace EvviZo {
             
             System.Drawing.SizeF sizeMm = new System.Drawing.SizeF((float)(reportWidth / 56.7d), (float)(reportHeight / 56.7d));
 
-            System.Drawing.PointF offset = global::w.ag.GetPrtPos_Pvnt();
+            System.Drawing.PointF offset = global::w.ClinicSettings.GetPrtPos_Pvnt();
 
             int left = checked((int)Math.Round((double)(((182f - sizeMm.Width) / 2f + offset.X) / 0.254f)));
             int top = checked((int)Math.Round((double)(((128f - sizeMm.Height) / 2f + offset.Y) / 0.254f)));

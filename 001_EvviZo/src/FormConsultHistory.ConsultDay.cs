@@ -209,7 +209,7 @@ namespace EvviZo
 		// in the image folder.
 		private string AttachmentFolder(ConsultTypeEnum kind)
 		{
-			return kind == ConsultTypeEnum.Movie ? global::w.ag.GetMoviePath() : ImageFolder;
+			return kind == ConsultTypeEnum.Movie ? global::w.ClinicSettings.GetMoviePath() : ImageFolder;
 		}
 
 		// Shows the pet's specs in the spec choice, which is open only for choosing one spec.

@@ -933,11 +933,11 @@ namespace EvviZo
 
 		private void wsg()
 		{
-			global::w.ag.xkw();
-			bool rsw = global::w.ag.rsw;
+			global::w.ClinicSettings.xkw();
+			bool rsw = global::w.ClinicSettings.rsw;
 			if (rsw)
 			{
-				global::w.ag.rsw = false;
+				global::w.ClinicSettings.rsw = false;
 				this.wqw();
 			}
 		}

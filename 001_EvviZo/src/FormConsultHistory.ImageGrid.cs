@@ -13,7 +13,7 @@ using System.Data.SqlClient;
 using System.Runtime.CompilerServices;
 using EvviZo;
 using modPublic = w.EtcFunction;
-using modPath = w.ag;
+using modPath = w.ClinicSettings;
 
 namespace EvviZo
 {

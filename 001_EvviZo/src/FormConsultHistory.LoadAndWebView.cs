@@ -8,7 +8,7 @@ using System.Text;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using CommonUtility = w.ag;
+using CommonUtility = w.ClinicSettings;
 
 namespace EvviZo
 {

@@ -9,7 +9,7 @@ using System.Windows.Forms;
 using App.Settings;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using MasterDataCache = w.ag;
+using MasterDataCache = w.ClinicSettings;
 
 namespace EvviZo
 {

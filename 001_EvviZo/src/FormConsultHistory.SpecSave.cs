@@ -110,7 +110,7 @@ namespace EvviZo
                         }
                         if (specId > 0)
                         {
-                            if (global::w.ag.xks())
+                            if (global::w.ClinicSettings.xks())
                             {
                                 beforeText = global::w.EtcFunction.xid(specId);
                             }
@@ -128,7 +128,7 @@ namespace EvviZo
                         }
                         else
                         {
-                            if (global::w.ag.xks())
+                            if (global::w.ClinicSettings.xks())
                             {
                                 beforeText = "";
                             }
@@ -190,7 +190,7 @@ namespace EvviZo
                         global::w.EtcFunction.UnLockSpec(specId);
                     }
                 }
-                if (succeeded && global::w.ag.xks())
+                if (succeeded && global::w.ClinicSettings.xks())
                 {
                     try
                     {
@@ -276,8 +276,8 @@ namespace EvviZo
             stringBuilder.Append(g.zfi() + SqlQuote(mta.c) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(mta.Q) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(mta.O) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ag.y(mta.O)) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ag.rsy(mta.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.y(mta.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.rsy(mta.O)) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(mta.L) + g.ydw());
             stringBuilder.Append((string)g.zhs() + g.zhp() + g.zhq() + g.zhq() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq());
             stringBuilder.Append((string)g.zhp() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.aocs() + g.zhp() + g.zhp());

@@ -256,7 +256,7 @@ namespace EvviZo
 			System.Drawing.Bitmap result = null;
 			try
 			{
-				string path = global::w.ag.GetMoviePath() + (string)global::g.kk.xpx() + Conversions.ToString(row[(string)global::g.kk.aaqu()]);
+				string path = global::w.ClinicSettings.GetMoviePath() + (string)global::g.kk.xpx() + Conversions.ToString(row[(string)global::g.kk.aaqu()]);
 				global::w.c movie = new global::w.c();
 				try
 				{

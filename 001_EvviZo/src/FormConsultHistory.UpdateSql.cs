@@ -400,7 +400,7 @@ namespace EvviZo
             fd.Perforation = true;
 
 			string text = Conversions.ToString(dr["photo"]);
-			string path= global::w.ag.GetMoviePath() + (string)global::g.kk.xpx() + text;
+			string path= global::w.ClinicSettings.GetMoviePath() + (string)global::g.kk.xpx() + text;
 			if (System.IO.File.Exists(path))
 			{
 				string text2 = Path.GetExtension(text).ToLower();

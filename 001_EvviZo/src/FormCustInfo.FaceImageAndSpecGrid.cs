@@ -251,7 +251,7 @@ namespace EvviZo
             switch (nqu.aas)
             {
                 case 0:
-                    if (!global::w.ag.xje() && !this.s(null))
+                    if (!global::w.ClinicSettings.xje() && !this.s(null))
                     {
                         return;
                     }
@@ -456,7 +456,7 @@ namespace EvviZo
 						return result;
 					}
 					string specSummary = "";
-					if (global::w.ag.xks())
+					if (global::w.ClinicSettings.xks())
 					{
 						specSummary = global::w.EtcFunction.xid(specId);
 					}
@@ -488,7 +488,7 @@ namespace EvviZo
 						deleted = false;
 						ProjectData.ClearProjectError();
 					}
-					if (deleted && global::w.ag.xks())
+					if (deleted && global::w.ClinicSettings.xks())
 					{
 						try
 						{

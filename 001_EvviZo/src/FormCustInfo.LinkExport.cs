@@ -13,7 +13,7 @@ namespace EvviZo
 	    /// fails; an unknown customer id shows a message but still returns true.
 	    /// </summary>
 	    private bool __n6b86b273ff34fce19d6b804e(string as_cust_id) {
-	        string ls_dir_name = global::w.ag.xjj();
+	        string ls_dir_name = global::w.ClinicSettings.xjj();
 	        string ls_drive_name;
 	
 	        // リージアス出力先フォルダが、C:の場合は、実際の起動ドライブに書き換え
@@ -270,17 +270,17 @@ namespace EvviZo
 	        // The Light product type never sends data to external systems, whatever the per-device
 	        // settings are.
 	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light) {
-	            if (global::w.ag.IsUseFcr() == true) {
+	            if (global::w.ClinicSettings.IsUseFcr() == true) {
 	                wxj();
 	            }
 
-	            if (global::w.ag.IsUseRegius() == true) {
+	            if (global::w.ClinicSettings.IsUseRegius() == true) {
 	                wxk();
 	            }
 
 	            // VitaCR output on a customer change needs both the device setting and the
 	            // change-trigger setting to be on.
-	            if (global::w.ag.IsUseVitaCR() == true && global::w.ag.IsOutputVitaCR_ByCustChange() == true) {
+	            if (global::w.ClinicSettings.IsUseVitaCR() == true && global::w.ClinicSettings.IsOutputVitaCR_ByCustChange() == true) {
 	                wxl();
 	            }
 	        }
@@ -367,7 +367,7 @@ namespace EvviZo
 	    private void wG(string as_value){
 	
 	        // Uses the same Light product check as the other external links before sending.
-	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ag.xis()) {
+	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ClinicSettings.xis()) {
 	            global::w.EtcFunction.xfb(as_value);
 	        }
 	
@@ -375,7 +375,7 @@ namespace EvviZo
 
 	    // ラボクオールCR連携
 	    private void __na9c7d3f3c1a0267175cb4b6f(int an_value) {
-	        if (global::w.ag.xix()) {
+	        if (global::w.ClinicSettings.xix()) {
 	            global::w.EtcFunction.xgb(an_value);
 	        }
 	    }
@@ -383,7 +383,7 @@ namespace EvviZo
 	    // ペピイ連携
 	    private void __n8241649609f88ccd2a0a5b23(int an_value)
 	    {
-	        if (global::w.ag.xjc()) {
+	        if (global::w.ClinicSettings.xjc()) {
 	            global::w.EtcFunction.rqu(an_value);
 	        }
 

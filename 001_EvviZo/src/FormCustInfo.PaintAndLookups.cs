@@ -13,7 +13,7 @@ using System.Text;
 using System.Threading;
 using System.Windows.Forms;
 using ac = global::w.ac;
-using ag = global::w.ag;
+using ag = global::w.ClinicSettings;
 using e = global::w.EtcFunction;
 namespace EvviZo
 {

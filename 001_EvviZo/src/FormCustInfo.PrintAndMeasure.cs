@@ -224,7 +224,7 @@ namespace EvviZo
                     sect.Fields[(string)g.kk.allf()].Top = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.alli()]));
 
                     // ロゴ表示
-                    sect.Fields[(string)g.kk.allf()].Picture = (object)w.ag.GetClinicLogo();
+                    sect.Fields[(string)g.kk.allf()].Picture = (object)w.ClinicSettings.GetClinicLogo();
                 }
                 else
                 {

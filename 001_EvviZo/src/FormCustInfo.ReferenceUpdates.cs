@@ -137,7 +137,7 @@ namespace EvviZo
 		}
 		private void SendLinkUpdate(int first, int second)
 		{
-			if (global::w.ag.xkh()) {
+			if (global::w.ClinicSettings.xkh()) {
 				global::w.EtcFunction.a(first, second);
 			}
 		}
@@ -183,7 +183,7 @@ namespace EvviZo
 					command.CommandText = sql.ToString();
 					command.ExecuteNonQuery();
 					sql.Clear();
-					int custNoDigit = global::w.ag.GetCustNoDigit();
+					int custNoDigit = global::w.ClinicSettings.GetCustNoDigit();
 					sql.Append((string) global::g.kk.yyj()  + global::w.ac.TBL_RESERVE);
 					sql.Append((string) global::g.kk.alae()  + EscapeSqlText(customer.x) + ((string) global::g.kk.ydw()));
 					sql.Append((string) global::g.kk.alaf()  + EscapeSqlText(customer.mh) + ((string) global::g.kk.ydw()));
@@ -232,7 +232,7 @@ namespace EvviZo
 					command.CommandText = sql.ToString();
 					command.ExecuteNonQuery();
 					sql.Clear();
-					int custNoDigit = global::w.ag.GetCustNoDigit();
+					int custNoDigit = global::w.ClinicSettings.GetCustNoDigit();
 					sql.Append((string) global::g.kk.yyj()  + global::w.ac.TBL_RESERVE);
 					sql.Append((string) global::g.kk.alck()  + EscapeSqlText(pet.c) + ((string) global::g.kk.ydw()));
 					sql.Append((string) global::g.kk.akyv()  + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(pet.aas));
@@ -354,8 +354,8 @@ namespace EvviZo
 				sql.Append((string) global::g.kk.akzq()  + EscapeSqlText(pet.M) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzr()  + EscapeSqlText(pet.K) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzs()  + ((pet.R != null) ? EscapeSqlText(pet.R) : "") + ((string) global::g.kk.ydw()));
-				sql.Append((string) global::g.kk.akzt()  + EscapeSqlText(global::w.ag.y(pet.O)) + ((string) global::g.kk.ydw()));
-				sql.Append((string) global::g.kk.akzu()  + EscapeSqlText(global::w.ag.rsy(pet.O)) + ((string) global::g.kk.ydw()));
+				sql.Append((string) global::g.kk.akzt()  + EscapeSqlText(global::w.ClinicSettings.y(pet.O)) + ((string) global::g.kk.ydw()));
+				sql.Append((string) global::g.kk.akzu()  + EscapeSqlText(global::w.ClinicSettings.rsy(pet.O)) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzv()  + EscapeSqlText(pet.O) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzw()  + EscapeSqlText(pet.L) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzx()  + EscapeSqlText(pet.B) + ((string) global::g.kk.ydw()));

@@ -2698,7 +2698,7 @@ namespace EvviZo
 			{
 				return plain;
 			}
-			return plain.PadLeft(global::w.ag.GetCustNoDigit(), '0');
+			return plain.PadLeft(global::w.ClinicSettings.GetCustNoDigit(), '0');
 		}
 
 		// 検索

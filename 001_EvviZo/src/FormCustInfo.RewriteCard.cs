@@ -17,7 +17,7 @@ namespace EvviZo
             System.Collections.IEnumerator rows = default;
             short deviceType = default;
             string nextReserve = "";
-            string rewriteMode = global::w.ag.xjb();
+            string rewriteMode = global::w.ClinicSettings.xjb();
             System.Data.SqlClient.SqlConnection connection;
             System.Data.SqlClient.SqlCommand command;
             System.Data.DataTable pets;
@@ -133,8 +133,8 @@ namespace EvviZo
                 }
             }
 
-            string deviceSetting = global::w.ag.xiw();
-            int deviceKind = global::w.ag.GetRewriteCardKind();
+            string deviceSetting = global::w.ClinicSettings.xiw();
+            int deviceKind = global::w.ClinicSettings.GetRewriteCardKind();
             string deviceName = "";
             int initResult = -999;
             if (Operators.CompareString(deviceSetting, global::w.ac.py, false) == 0 & deviceKind == 1)
@@ -154,7 +154,7 @@ namespace EvviZo
                 Cursor = System.Windows.Forms.Cursors.WaitCursor;
                 global::w.RewriteCard.sBln_RWInitFlag = false;
                 global::w.RewriteCard.sBln_RWCancel = false;
-                global::w.ag.xju();
+                global::w.ClinicSettings.xju();
                 switch (deviceKind - 1)
                 {
                     case 0:
@@ -167,7 +167,7 @@ namespace EvviZo
                     case 1:
                         {
                             deviceName = (string)global::g.kk.alqy();
-                            switch (global::w.ag.rtf())
+                            switch (global::w.ClinicSettings.rtf())
                             {
                                 case 0:
                                     {

@@ -168,8 +168,8 @@ namespace EvviZo
                 sb.Append(prefix + Conversions.ToString(Conversions.ToInteger(dr[(string)kk.zie()])));
                 decimal zeiKomi = Conversions.ToDecimal(dr[(string)kk.zii()]);
                 decimal zeiNuki = Conversions.ToDecimal(dr[(string)kk.ahvr()]);
-                w.ag.TaxType tax = w.ag.GetTaxType();
-                if (tax == w.ag.TaxType.OutTax)
+                w.ClinicSettings.TaxType tax = w.ClinicSettings.GetTaxType();
+                if (tax == w.ClinicSettings.TaxType.OutTax)
                 {
                     zeiNuki = zeiKomi + new decimal(w.EtcFunction.ә.GetOutTax(zeiKomi));
                 }

@@ -88,9 +88,9 @@ namespace EvviZo
 			bool result;
 			try
 			{
-				global::w.ag.ConnectTest();
-				global::w.ag.QueryTest();
-				global::w.ag.GetDataSetFromHD_TopOne();
+				global::w.ClinicSettings.ConnectTest();
+				global::w.ClinicSettings.QueryTest();
+				global::w.ClinicSettings.GetDataSetFromHD_TopOne();
 			}
 			catch (Exception ex)
 			{
@@ -180,7 +180,7 @@ namespace EvviZo
 		{
 			bool flag = false;
 			bool result;
-			if (global::w.ag.z())
+			if (global::w.ClinicSettings.z())
 			{
 				try
 				{
@@ -202,7 +202,7 @@ namespace EvviZo
 						if (dataTable.Rows.Count > 0)
 						{
 							int num = Conversions.ToInteger(dataTable.Rows[0][(string)global::g.kk.aauf()]);
-							if (global::w.ag.GetCustNoDigit() == 5)
+							if (global::w.ClinicSettings.GetCustNoDigit() == 5)
 							{
 								flag = (num < 99999);
 							}
@@ -235,7 +235,7 @@ namespace EvviZo
 			{
 				string text = "カルテ番号の入力可能桁数が上限に達しました。番号の桁数上限は";
 				string str;
-				if (global::w.ag.GetCustNoDigit() != 5)
+				if (global::w.ClinicSettings.GetCustNoDigit() != 5)
 				{
 					str = "999999";
 				}
@@ -299,7 +299,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (global::w.ag.IsUseVitaCR() && global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat) == 0)
+			if (global::w.ClinicSettings.IsUseVitaCR() && global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat) == 0)
 			{
 				MessageBox.Show("ビータ画像データ取り込みをご利用の場合、登録済ペットの[オス/メス]情報の修正はご利用できません。", "ご注意", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 			}
@@ -355,13 +355,13 @@ namespace EvviZo
 					SetCustDetail(nqt.mf);
 					SetPetsDetail(nqt.mf);
 					RefreshCustList();
-					if (global::w.ag.IsUseCustFaceFile() && frm_cust_edit.is_face_edit)
+					if (global::w.ClinicSettings.IsUseCustFaceFile() && frm_cust_edit.is_face_edit)
 					{
 						SaveImageToServer(nqu.aao);
 					}
 					SetCustDetailEditLog(nqt.w);
 					SetPetDetailEditLog(nqu.w);
-					if (global::w.ag.IsUseCloudflare())
+					if (global::w.ClinicSettings.IsUseCloudflare())
 					{
 						global::w.EtcFunction.SyncOneCustomer(nqu.aao);
 					}
@@ -577,7 +577,7 @@ namespace EvviZo
 		{
 			Dictionary<int, string[]> dictionary = new Dictionary<int, string[]>();
 			bool result;
-			if (global::w.ag.IsUseVitaCR_VFile())
+			if (global::w.ClinicSettings.IsUseVitaCR_VFile())
 			{
 				SqlConnection sqlConnection = new SqlConnection(global::w.ac.ConnectionString1);
 				try
@@ -661,7 +661,7 @@ namespace EvviZo
 				ProjectData.ClearProjectError();
 				return result;
 			}
-			if (global::w.ag.IsUseVitaCR_VFile())
+			if (global::w.ClinicSettings.IsUseVitaCR_VFile())
 			{
 				foreach (KeyValuePair<int, string[]> current in dictionary)
 				{

@@ -105,8 +105,8 @@ namespace EvviZo
 
         private void bp()
         {
-            ag.J();
-            ag.D();
+            ClinicSettings.J();
+            ClinicSettings.D();
         }
         /// <summary>
         /// ラベルをリンクボタンに合わせて再配置する

@@ -169,13 +169,13 @@ namespace EvviZo
         private void ApplyPostCardLayout(C1.C1Report.C1Report report, ref int contentsOffset)
         {
             // 郵便番号処理
-            ag.J();
+            ClinicSettings.J();
 
-            report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwp()].Visible = ag.K();
+            report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwp()].Visible = ClinicSettings.K();
 
-            if (ag.IsShowPostpaid())
+            if (ClinicSettings.IsShowPostpaid())
             {
-                report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwq()].Picture = ag.GetImgPostpaid();
+                report.Sections[C1.C1Report.SectionTypeEnum.PageHeader].Fields[(string)kk.aiwq()].Picture = ClinicSettings.GetImgPostpaid();
             }
             else
             {
@@ -183,7 +183,7 @@ namespace EvviZo
             }
 
             {
-                System.Drawing.Point offset = ag.GetOffset_PostCard_Postcode();
+                System.Drawing.Point offset = ClinicSettings.GetOffset_PostCard_Postcode();
                 {
                     C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.PageHeader];
                     int index = 0;
@@ -201,7 +201,7 @@ namespace EvviZo
 
             //-> 宛名
             {
-                System.Drawing.Point offset = ag.GetOffset_PostCard_AddrName();
+                System.Drawing.Point offset = ClinicSettings.GetOffset_PostCard_AddrName();
                 {
                     C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                     double topOffset = global::w.EtcFunction.MmToTwips(offset.Y);
@@ -222,11 +222,11 @@ namespace EvviZo
             }
 
             //->区切線
-            report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivt()].Visible = ag.IsShowDivideLine();
+            report.Sections[C1.C1Report.SectionTypeEnum.Detail].Fields[(string)kk.aivt()].Visible = ClinicSettings.IsShowDivideLine();
 
             //-> 文
             {
-                System.Drawing.Point offset = ag.GetOffset_PostCard_Contents();
+                System.Drawing.Point offset = ClinicSettings.GetOffset_PostCard_Contents();
                 {
                     C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                     C1.C1Report.Field field = section.Fields[(string)kk.aivt()];
@@ -267,10 +267,10 @@ namespace EvviZo
             }
 
             //-> ロゴ画像
-            if (ag.IsShowClinicName_PostCard())
+            if (ClinicSettings.IsShowClinicName_PostCard())
             {
                 {
-                    System.Drawing.Point offset = ag.GetOffset_PostCard_ClinicLogo();
+                    System.Drawing.Point offset = ClinicSettings.GetOffset_PostCard_ClinicLogo();
                     {
                         C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                         C1.C1Report.Field field = section.Fields[(string)kk.aiwr()];
@@ -383,7 +383,7 @@ namespace EvviZo
                     case DmType.PetKind:
                         {
                             //混合
-                            string[] kinds = ag.c();
+                            string[] kinds = ClinicSettings.c();
                             object kind = our.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
                             {
@@ -391,11 +391,11 @@ namespace EvviZo
                             }
                             else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[0], false))
                             {
-                                heading = kk.xua() + ag.c()[0] + kk.aiwo();
+                                heading = kk.xua() + ClinicSettings.c()[0] + kk.aiwo();
                             }
                             else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[1], false))
                             {
-                                heading = kk.xua() + ag.c()[1] + kk.aiwo();
+                                heading = kk.xua() + ClinicSettings.c()[1] + kk.aiwo();
                             }
                             break;
                         }
@@ -503,7 +503,7 @@ namespace EvviZo
                     case DmType.PetKind:
                         {
                             //混合
-                            string[] kinds = ag.x();
+                            string[] kinds = ClinicSettings.x();
                             object kind = our.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
                             {
@@ -618,7 +618,7 @@ namespace EvviZo
                     case DmType.PetKind:
                         {
                             //混合
-                            string[] kinds = ag.c();
+                            string[] kinds = ClinicSettings.c();
                             object kind = our.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
                             {
@@ -626,11 +626,11 @@ namespace EvviZo
                             }
                             else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[0], false))
                             {
-                                heading = (kk.aivn() + ag.c()[0] + kk.aivo());
+                                heading = (kk.aivn() + ClinicSettings.c()[0] + kk.aivo());
                             }
                             else if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(kind, kinds[1], false))
                             {
-                                heading = (kk.aivn() + ag.c()[1] + kk.aivo());
+                                heading = (kk.aivn() + ClinicSettings.c()[1] + kk.aivo());
                             }
                             break;
                         }

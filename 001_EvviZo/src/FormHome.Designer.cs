@@ -13,7 +13,7 @@ namespace EvviZo
     using ACTable = global::w.ac;
     using kk = global::g.kk;
     using PublicFunction = global::w.EtcFunction;
-    using SystemSetting = global::w.ag;
+    using SystemSetting = global::w.ClinicSettings;
 
     [DesignerGenerated]
     public partial class FormHome : Form

@@ -2289,12 +2289,12 @@ namespace EvviZo
 			cbbx.Items.Clear();
 			if (all_staff)
 			{
-				cbbx.Items.AddRange(global::w.ag.w());
+				cbbx.Items.AddRange(global::w.ClinicSettings.w());
 			}
 			else
 			{
-				cbbx.Items.Add(global::w.ag.GetDirector());
-				cbbx.Items.AddRange(global::w.ag.GetVeterinarys());
+				cbbx.Items.Add(global::w.ClinicSettings.GetDirector());
+				cbbx.Items.AddRange(global::w.ClinicSettings.GetVeterinarys());
 			}
 			// The deputy is added only when the name is set and not already in the list. The
 			// deputy never appears twice, and an empty deputy adds no blank row.

@@ -421,8 +421,8 @@ namespace EvviZo
 			Nl(sender, e);
 			Nm(sender, e);
 			cbbx_comment_title.Items.Clear();
-			cbbx_comment_title.Items.Add(global::w.ag.GetDirector());
-			cbbx_comment_title.Items.AddRange(global::w.ag.GetVeterinarys());
+			cbbx_comment_title.Items.Add(global::w.ClinicSettings.GetDirector());
+			cbbx_comment_title.Items.AddRange(global::w.ClinicSettings.GetVeterinarys());
 			cbbx_sheettype.Items.Clear();
 			cbbx_sheettype.Items.AddRange(new object[] { global::w.ac.oj, m_sheet_target2, m_sheet_target3 });
 			cbbx_sheettype.SelectedIndex = 0;

@@ -4,7 +4,7 @@ using Microsoft.VisualBasic;
 using System.Windows.Forms;
 
 using EvviZo;
-using main = w.ag;
+using main = w.ClinicSettings;
 
 namespace EvviZo
 {

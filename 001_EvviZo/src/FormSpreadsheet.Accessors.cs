@@ -172,11 +172,11 @@ namespace EvviZo {
 		{
 			bool result = false;
 			string message;
-			if (global::w.ag.xko()) {
+			if (global::w.ClinicSettings.xko()) {
 				if (!global::Microsoft.VisualBasic.CompilerServices.Versioned.IsNumeric(code)) {
 					code = global::g.ResourceStrings.zaf();
 				}
-				if (global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(global::w.ag.i(), code, false) == 0) {
+				if (global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(global::w.ClinicSettings.i(), code, false) == 0) {
 					result = true;
 				} else {
 					result = false;

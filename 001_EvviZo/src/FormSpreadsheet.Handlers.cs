@@ -371,7 +371,7 @@ namespace EvviZo
 		// companies come from the clinic's settings.
 		private void btn_disp_opt_Click(object sender, EventArgs e)
 		{
-			DialogSpreadSheetFilter dialog = new DialogSpreadSheetFilter(rbf, rbg, rbh, rbi, rbj, rbk, new List<string>(global::w.ag.GetCreditCardList()));
+			DialogSpreadSheetFilter dialog = new DialogSpreadSheetFilter(rbf, rbg, rbh, rbi, rbj, rbk, new List<string>(global::w.ClinicSettings.GetCreditCardList()));
 			if (dialog.ShowDialog(this) != DialogResult.OK)
 			{
 				return;

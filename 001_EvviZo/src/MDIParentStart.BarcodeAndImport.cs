@@ -555,7 +555,7 @@ namespace EvviZo
             }
             try
             {
-                if (global::w.ag.xks())
+                if (global::w.ClinicSettings.xks())
                 {
                     global::w.EtcFunction.j();
                 }

@@ -144,7 +144,7 @@ namespace EvviZo
 						continue;
 					}
 					string sYMD = "";
-					int n = global::w.ag.h();
+					int n = global::w.ClinicSettings.h();
 					try
 					{
 						// Lines are taken as newest first: when a line's month is larger than the
@@ -508,7 +508,7 @@ namespace EvviZo
 			{
 
 				string sIp = global::g.kk.adju();
-				string sPort = global::w.ag.rth();
+				string sPort = global::w.ClinicSettings.rth();
 				// The payload is sHai16 and sCno joined by the separator from zae(), sent as
 				// UTF-8; send failures are swallowed.
 				var byt = System.Text.Encoding.UTF8.GetBytes(sHai16 + global::g.kk.zae() + sCno);
@@ -552,7 +552,7 @@ namespace EvviZo
 			string sPort = "";
 			try
 			{
-				sPort = global::w.ag.rth();
+				sPort = global::w.ClinicSettings.rth();
 				System.Net.IPEndPoint iep = new System.Net.IPEndPoint(System.Net.IPAddress.Any, Conversions.ToInteger(sPort));
 				rlh = new System.Net.Sockets.UdpClient(iep);
 				rlh.BeginReceive(new System.AsyncCallback(this.UdpReceiveCallback), rlh);

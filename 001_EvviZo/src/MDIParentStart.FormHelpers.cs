@@ -299,15 +299,15 @@ namespace EvviZo
 
 		private void RunDailyTask()
 		{
-			// The task runs only when ag.xjk() is true. A log line and a log entry are written
+			// The task runs only when ClinicSettings.xjk() is true. A log line and a log entry are written
 			// before the work starts.
-			if (ag.xjk())
+			if (ClinicSettings.xjk())
 			{
 				EtcFunction.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
 				rju.AddLog(kk.abpz());
-				// ag.I() runs before the guarded call, so it is not covered by the message box
+				// ClinicSettings.I() runs before the guarded call, so it is not covered by the message box
 				// below.
-				ag.I();
+				ClinicSettings.I();
 				try
 				{
 					// A failure here is shown to the user and cleared instead of being thrown.
@@ -646,7 +646,7 @@ namespace EvviZo
 			{
 				if (form.rjy != null && form.rjy.IsOpen)
 				{
-					string terminal = ag.S();
+					string terminal = ClinicSettings.S();
 					if (Operators.CompareString(terminal, ac.ALOHA, false) == 0)
 					{
 						form.rkr.Clear();
@@ -665,8 +665,8 @@ namespace EvviZo
 						form.rjy.Write(firstBytes, 0, firstBytes.Length);
 						byte[] secondBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwa()));
 						form.rjy.Write(secondBytes, 0, secondBytes.Length);
-						// A third string is sent only when ag.rtd() returns 3.
-						if (ag.rtd() == 3)
+						// A third string is sent only when ClinicSettings.rtd() returns 3.
+						if (ClinicSettings.rtd() == 3)
 						{
 							byte[] thirdBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwb()));
 							form.rjy.Write(thirdBytes, 0, thirdBytes.Length);
@@ -707,7 +707,7 @@ namespace EvviZo
 			{
 				// The terminal type is checked when the dialog is created. Changing it later does
 				// not change an open dialog.
-				bool isAloha = Operators.CompareString(ag.S(), ac.ALOHA, false) == 0;
+				bool isAloha = Operators.CompareString(ClinicSettings.S(), ac.ALOHA, false) == 0;
 				if (form.rlk == null)
 				{
 					form.rlk = new DialogCallingHistory(form, form.rld, isAloha);

@@ -4,7 +4,7 @@ using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Data;
 using System.Windows.Forms;
-using MasterDataCache = global::w.ag;
+using MasterDataCache = global::w.ClinicSettings;
 
 namespace EvviZo
 {

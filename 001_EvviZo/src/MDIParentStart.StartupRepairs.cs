@@ -158,8 +158,8 @@ namespace EvviZo
             // client installations skip straight to the two steps that always run.
             if (IsServer == true)
             {
-                // Trial editions never reset the ND master data, even when w.ag.d() is true.
-                if (w.ag.d() == true && rio != w.ac.ProductType.Trial)
+                // Trial editions never reset the ND master data, even when w.ClinicSettings.d() is true.
+                if (w.ClinicSettings.d() == true && rio != w.ac.ProductType.Trial)
                 {
                     hW();
                 }
@@ -197,11 +197,11 @@ namespace EvviZo
         private void hW()
         {
             // NDマスターデータをデータベースから再セット
-            if (w.ag.xip())
+            if (w.ClinicSettings.xip())
             {
-                // The direct ND update runs only when w.ag.X() returns an empty string; otherwise
+                // The direct ND update runs only when w.ClinicSettings.X() returns an empty string; otherwise
                 // the data is just reloaded below.
-                var strNdCode = w.ag.X();
+                var strNdCode = w.ClinicSettings.X();
                 if (strNdCode == "")
                 {
                     using (var cn = new SqlConnection(w.ac.ConnectionString2))
@@ -229,9 +229,9 @@ namespace EvviZo
                     }
                 }
 
-                // This reload runs whenever w.ag.xip() is true, whether or not the update above
+                // This reload runs whenever w.ClinicSettings.xip() is true, whether or not the update above
                 // ran or succeeded.
-                w.ag.LoadNdFromDB();
+                w.ClinicSettings.LoadNdFromDB();
             }
         }
 

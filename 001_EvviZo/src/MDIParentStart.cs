@@ -13,7 +13,7 @@ using C1.Win.C1Sizer;
 using Microsoft.VisualBasic.CompilerServices;
 using AppConst = global::w.ac;
 using SessionInfo = global::w.CustomerRecord;
-using MasterData = global::w.ag;
+using MasterData = global::w.ClinicSettings;
 
 namespace EvviZo
 {

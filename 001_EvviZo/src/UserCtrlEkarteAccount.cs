@@ -2828,7 +2828,7 @@ namespace EvviZo
                             e.Style = flexGrid.Styles[StyleNameDiscount];
                         }
                     }
-                    else if (Operators.CompareString(name, "details_memo", false) == 0 && !global::w.ag.IsUse_ByAtteingSpecDetail())
+                    else if (Operators.CompareString(name, "details_memo", false) == 0 && !global::w.ClinicSettings.IsUse_ByAtteingSpecDetail())
                     {
                         e.Style = flexGrid.Styles[StyleNameEditable];
                     }
@@ -3407,13 +3407,13 @@ namespace EvviZo
             }
             else
             {
-                if (global::w.ag.xko())
+                if (global::w.ClinicSettings.xko())
                 {
                     bool locked = Conversions.ToBoolean(this._specRow["lock_flg"]);
                     if (locked)
                     {
                         string lastPcName = Conversions.ToString(this._specRow["last_pc_name"]);
-                        if (Operators.CompareString(global::w.ag.i(), lastPcName, false) == 0)
+                        if (Operators.CompareString(global::w.ClinicSettings.i(), lastPcName, false) == 0)
                         {
                             editable = true;
                         }

@@ -155,7 +155,7 @@ namespace EvviZo.Tests.Jobs
 		[Fact]
 		public void UnregisteredKarteEntryListsThePetKinds()
 		{
-			Type ag = typeof(MDIParentStart).Assembly.GetType("w.ag");
+			Type ag = typeof(MDIParentStart).Assembly.GetType("w.ClinicSettings");
 			string column = (string)typeof(MDIParentStart).Assembly.GetType("g.kk").GetMethod("aajq", Reflect.Any).Invoke(null, null);
 			System.Data.DataTable kinds = new System.Data.DataTable();
 			kinds.Columns.Add(column);

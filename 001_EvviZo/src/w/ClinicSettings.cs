@@ -9,7 +9,7 @@ using Microsoft.VisualBasic;
 
 namespace w
 {
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
         // クリニック情報を格納するテーブル
         private static DataTable dtClinicData;
@@ -121,7 +121,7 @@ namespace w
         /// created empty are filled only by an explicit Load call, so reading one before its Load
         /// sees zero rows rather than a null.
         /// </summary>
-        static ag() {
+        static ClinicSettings() {
             dtClinicData = null;
             dtVeterinarys = null;
             dtStaffs = null;

@@ -273,7 +273,7 @@ namespace w
 			/// </summary>
 			internal static ac.InsuranceType GetInsType(string ins_plancode)
 			{
-				return (ac.InsuranceType)Conversions.ToInteger(ag.GetInsIdFromPlanCode(ins_plancode));
+				return (ac.InsuranceType)Conversions.ToInteger(ClinicSettings.GetInsIdFromPlanCode(ins_plancode));
 			}
 
 			/// <summary>

@@ -16,12 +16,12 @@ namespace w
             internal static bool SetVitaCROutput(string flow_id, string dir, string file_name, int output_type, string command, string delFileFlag, string msg1Flag, string msg2Flag)
             {
                 bool result;
-                string BetCROutputPath = ag.GetVitaCROutputPath();
+                string BetCROutputPath = ClinicSettings.GetVitaCROutputPath();
                 if (IsServerPC())
                 {
                     try
                     {
-                        int VitaCROutput = ag.GetVitaCROutput();
+                        int VitaCROutput = ClinicSettings.GetVitaCROutput();
                         // Modes 0 and 2 are treated alike. Mode 1 only checks that the folder
                         // exists and never creates it. Any other value skips all folder checks and
                         // goes straight to writing the file.
@@ -85,7 +85,7 @@ namespace w
                 {
                     try
                     {
-                        int VitaCROutput2 = ag.GetVitaCROutput();
+                        int VitaCROutput2 = ClinicSettings.GetVitaCROutput();
                         if (VitaCROutput2 == 0 || VitaCROutput2 == 2)
                         {
                             string root = Path.GetPathRoot(Assembly.GetExecutingAssembly().Location);
@@ -125,7 +125,7 @@ namespace w
 
                     }
                 }
-                if (!ag.xjq())
+                if (!ClinicSettings.xjq())
                 {
                     // This parses both parts of flow_id as integers and rejoins them, which drops
                     // leading zeros. For example, "007" and "01" become "7" and "1". Parts after

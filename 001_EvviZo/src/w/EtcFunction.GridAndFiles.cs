@@ -382,12 +382,12 @@ namespace w
 			/// </summary>
 			internal static bool WriteFcrFile(string patientId, string lastName, string lastNameKana, string firstName, string firstNameKana, string note, string detail)
 			{
-				string outputPath = ag.GetFcrOutputPath();
+				string outputPath = ClinicSettings.GetFcrOutputPath();
 				if (IsServerPC())
 				{
 					try
 					{
-						switch (ag.GetFcrOutput())
+						switch (ClinicSettings.GetFcrOutput())
 						{
 						case 0:
 						case 2:
@@ -439,7 +439,7 @@ namespace w
 				{
 					try
 					{
-						switch (ag.GetFcrOutput())
+						switch (ClinicSettings.GetFcrOutput())
 						{
 						case 0:
 						case 2:
@@ -481,7 +481,7 @@ namespace w
 				// becomes "7"+sep+"12". An id with fewer than two parts, or with non-numeric
 				// parts, throws here. This code is outside any try block, so the exception leaves
 				// the method.
-				if (!ag.xiq())
+				if (!ClinicSettings.xiq())
 				{
 					int idFirst = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[0]);
 					int idSecond = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[1]);
@@ -582,12 +582,12 @@ namespace w
 			/// </summary>
 			internal static bool WriteRegiusFile(string patientId, string lastName, string lastNameKana, string firstName, string firstNameKana, string note, string detail)
 			{
-				string outputPath = ag.GetRegiusOutputPath();
+				string outputPath = ClinicSettings.GetRegiusOutputPath();
 				if (IsServerPC())
 				{
 					try
 					{
-						switch (ag.GetRegiusOutput())
+						switch (ClinicSettings.GetRegiusOutput())
 						{
 						case 0:
 						case 2:
@@ -636,7 +636,7 @@ namespace w
 				{
 					try
 					{
-						switch (ag.GetRegiusOutput())
+						switch (ClinicSettings.GetRegiusOutput())
 						{
 						case 0:
 						case 2:
@@ -670,7 +670,7 @@ namespace w
 						return false;
 					}
 				}
-				if (!ag.xjp())
+				if (!ClinicSettings.xjp())
 				{
 					int idFirst = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[0]);
 					int idSecond = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[1]);

@@ -37,7 +37,7 @@ namespace w
 			bool result = false;
 
 			//初期化処理
-			string OpPath = ag.E((String)global::g.kk.aavb());
+			string OpPath = ClinicSettings.E((String)global::g.kk.aavb());
 			//レコード情報保存先ファイルパスの先頭の「"」消去
 			char[] leadingQuotes = new char[]
 			{
@@ -87,7 +87,7 @@ namespace w
                 // Settings are parsed into static fields that xik and a(DataRow, int) read later.
                 // If parsing throws, the warning below is shown and the method carries on with
                 // whatever fields were set before the failure or kept from an earlier call.
-                string fileSetting = ag.E((String)global::g.kk.aavg()).Trim();
+                string fileSetting = ClinicSettings.E((String)global::g.kk.aavg()).Trim();
                 // The output extension comes from this setting. The rpo flag is only ever set to
                 // true here and is never reset to false in this method.
                 if (fileSetting.StartsWith((String)global::g.kk.aavh()))
@@ -106,17 +106,17 @@ namespace w
 					rpn = (String)global::g.kk.aanz();
 				}
                 rpp = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(
-                    ag.E((String)global::g.kk.aavi()), (String)global::g.kk.zaf(), false
+                    ClinicSettings.E((String)global::g.kk.aavi()), (String)global::g.kk.zaf(), false
                 ) == 0;
                 // rpq must hold at least 9 entries and rpr at least 8, because they are indexed up
                 // to rpq[8] and rpr[7] here and in xik. A shorter list throws
                 // IndexOutOfRangeException, which the catch below reports.
-                rpq = Strings.Split(ag.E((String)global::g.kk.aavj()), (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
-				rpr = Strings.Split(ag.E((String)global::g.kk.aavk()), (String)global::g.kk.zae(), -1, 
+                rpq = Strings.Split(ClinicSettings.E((String)global::g.kk.aavj()), (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
+				rpr = Strings.Split(ClinicSettings.E((String)global::g.kk.aavk()), (String)global::g.kk.zae(), -1, 
                     Microsoft.VisualBasic.CompareMethod.Binary);
 				// The kana style maps to rps as 0, 1 or 2. Any value that matches no option falls
 				// back to 0, the same as the first option.
-				string kanaSetting = ag.E((String)global::g.kk.aavl());
+				string kanaSetting = ClinicSettings.E((String)global::g.kk.aavl());
 				if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(kanaSetting, (String)global::g.kk.ylh(), 
                     false) == 0)
 				{
@@ -142,7 +142,7 @@ namespace w
 						}
 					}
 				}
-                rpt = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(ag.E((String)global::g.kk.aavm()), (String)global::g.kk.zaf(), 
+                rpt = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(ClinicSettings.E((String)global::g.kk.aavm()), (String)global::g.kk.zaf(), 
                     false) == 0;
 				// rpq[0], rpq[8], rpr[5] and rpr[6] hold a flag followed by an option, separated
 				// by xpw, and the option is read from index 1. If an entry has no xpw part, the

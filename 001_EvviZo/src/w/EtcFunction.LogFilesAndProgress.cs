@@ -1187,7 +1187,7 @@ namespace w
                 }
 
                 //カウンターコードの桁数
-                int intDigit = ag.GetCustNoDigit(); //カウンターコードの最大桁数
+                int intDigit = ClinicSettings.GetCustNoDigit(); //カウンターコードの最大桁数
 
                 if (i.KeyChar == 8) //Backspaceキーが押下された場合
                 {

@@ -17,7 +17,7 @@ namespace w
     internal partial class EtcFunction
     {
         /// <summary>
-        /// Gathers the .log files from the directory given by ag.g(1). Each row not yet in the
+        /// Gathers the .log files from the directory given by ClinicSettings.g(1). Each row not yet in the
         /// table, matched by TEST_TIME, is inserted in one transaction, then every gathered file is
         /// moved to the archive folder. Files are moved only after the commit, so a failed import
         /// leaves them in place to be read again.
@@ -27,7 +27,7 @@ namespace w
             try
             {
                 int num = 1;
-                string directoryLogPath = ag.g(num);
+                string directoryLogPath = ClinicSettings.g(num);
                 if (Directory.Exists(directoryLogPath))
                 {
                     List<string> list = new List<string>();
@@ -731,14 +731,14 @@ namespace w
             return stringBuilder.ToString();
         }
         /// <summary>
-        /// When ag.xks() is true and the event table holds more than 10000 rows, this runs a delete
+        /// When ClinicSettings.xks() is true and the event table holds more than 10000 rows, this runs a delete
         /// meant to bring the table back toward that limit. Errors are swallowed.
         /// </summary>
         internal static void TrimEventLog()
         {
             try
             {
-                bool flag = ag.xks();
+                bool flag = ClinicSettings.xks();
                 if (flag)
                 {
                     int num = 10000;
@@ -782,14 +782,14 @@ namespace w
             }
         }
         /// <summary>
-        /// When ag.xko() is false the check is skipped and true is returned. Otherwise the recipe
-        /// passes only if the PC_NICKNAME saved for iSpec_id equals ag.i(), compared
+        /// When ClinicSettings.xko() is false the check is skipped and true is returned. Otherwise the recipe
+        /// passes only if the PC_NICKNAME saved for iSpec_id equals ClinicSettings.i(), compared
         /// case-sensitively. On a database error, false is returned after a message is shown.
         /// </summary>
         internal static bool CheckSpecPcName(int iSpec_id, string strPcName)
         {
             bool result = false;
-            if (ag.xko())
+            if (ClinicSettings.xko())
             {
                 try
                 {
@@ -801,7 +801,7 @@ namespace w
                         SqlCommand sqlCommand = sqlConnection.CreateCommand();
                         sqlCommand.CommandText = "SELECT PC_NICKNAME FROM " + ac.TBL_SPEC + " WHERE SPEC_ID = " + Conversions.ToString(iSpec_id) + "";
                         // A missing spec gives a null scalar. It converts to an empty string and
-                        // so fails the comparison unless ag.i() is also empty.
+                        // so fails the comparison unless ClinicSettings.i() is also empty.
                         text = Conversions.ToString(sqlCommand.ExecuteScalar());
                     }
                     finally
@@ -811,7 +811,7 @@ namespace w
                             ((IDisposable)sqlConnection).Dispose();
                         }
                     }
-                    bool flag = Operators.CompareString(ag.i(), text, false) == 0;
+                    bool flag = Operators.CompareString(ClinicSettings.i(), text, false) == 0;
                     if (flag)
                     {
                         result = true;

@@ -501,23 +501,23 @@ namespace w
                 int returnValue = 0;
                 // Takes the tax share out of a tax-inclusive amount as amount * rate / (1 + rate).
                 // At a rate of 0.1, 1100 holds 100 of tax.
-                decimal @decimal = decimal.Divide(decimal.Multiply(amount, ag.GetTaxRate()), decimal.Add(decimal.One, ag.GetTaxRate()));
-                decimal decimal2 = decimal.Divide(decimal.Multiply(otherAmount, ag.GetTaxRate()), decimal.Add(decimal.One, ag.GetTaxRate()));
+                decimal @decimal = decimal.Divide(decimal.Multiply(amount, ClinicSettings.GetTaxRate()), decimal.Add(decimal.One, ClinicSettings.GetTaxRate()));
+                decimal decimal2 = decimal.Divide(decimal.Multiply(otherAmount, ClinicSettings.GetTaxRate()), decimal.Add(decimal.One, ClinicSettings.GetTaxRate()));
 
                 // Each amount is rounded on its own before subtracting, so the result is the
                 // difference of two rounded tax figures. Rounding the raw difference can give a
                 // different number. Unknown round types return 0.
-                switch (ag.GetRoundTypeByInTax())
+                switch (ClinicSettings.GetRoundTypeByInTax())
                 {
-                    case ag.RoundTypeByInTax.Round:
+                    case ClinicSettings.RoundTypeByInTax.Round:
                         returnValue = Convert.ToInt32(decimal.Subtract(Math.Round(@decimal, 0, MidpointRounding.AwayFromZero), Math.Round(decimal2, 0, MidpointRounding.AwayFromZero)));
                         break;
-                    case ag.RoundTypeByInTax.RoundUp:
+                    case ClinicSettings.RoundTypeByInTax.RoundUp:
                         // Ceiling rounds toward positive infinity for negative amounts too, so
                         // -1.5 becomes -1.
                         returnValue = Convert.ToInt32(decimal.Subtract(Math.Ceiling(@decimal), Math.Ceiling(decimal2)));
                         break;
-                    case ag.RoundTypeByInTax.RoundDown:
+                    case ClinicSettings.RoundTypeByInTax.RoundDown:
                         // Fix truncates toward zero, so negative amounts round up toward zero
                         // rather than down.
                         returnValue = Convert.ToInt32(decimal.Subtract(Conversion.Fix(@decimal), Conversion.Fix(decimal2)));
@@ -531,32 +531,32 @@ namespace w
                 int returnValue = 0;
                 // Outside tax is the amount times the rate, rounded by the outside tax type.
                 // Convert.ToInt32 throws if the rounded value does not fit an int.
-                returnValue = Convert.ToInt32(GetRoundValueByOutTax(decimal.Multiply(amount, ag.GetTaxRate())));
+                returnValue = Convert.ToInt32(GetRoundValueByOutTax(decimal.Multiply(amount, ClinicSettings.GetTaxRate())));
                 return returnValue;
             }
 
             internal static decimal RoundByOutTaxType(decimal amount)
             {
                 decimal returnValue = default;
-                switch (ag.GetRoundTypeByOutTax())
+                switch (ClinicSettings.GetRoundTypeByOutTax())
                 {
-                    case ag.RoundTypeByOutTax.Round_Ten:
+                    case ClinicSettings.RoundTypeByOutTax.Round_Ten:
                         // Rounds to the nearest ten with halves away from zero, so 125 becomes 130
                         // and -125 becomes -130.
                         returnValue = decimal.Multiply(Math.Round(decimal.Divide(amount, new decimal(10L)), 0, MidpointRounding.AwayFromZero), new decimal(10L));
                         break;
-                    case ag.RoundTypeByOutTax.RoundDown_Ten:
+                    case ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
                         // Fix truncates toward zero, so 129 becomes 120 and -129 becomes -120
                         // rather than -130.
                         returnValue = decimal.Multiply(Conversion.Fix(decimal.Divide(amount, new decimal(10L))), new decimal(10L));
                         break;
-                    case ag.RoundTypeByOutTax.Round_One:
+                    case ClinicSettings.RoundTypeByOutTax.Round_One:
                         returnValue = Math.Round(amount, 0, MidpointRounding.AwayFromZero);
                         break;
-                    case ag.RoundTypeByOutTax.RoundDown_One:
+                    case ClinicSettings.RoundTypeByOutTax.RoundDown_One:
                         returnValue = Conversion.Fix(amount);
                         break;
-                    case ag.RoundTypeByOutTax.FiveRound:
+                    case ClinicSettings.RoundTypeByOutTax.FiveRound:
                         // FiveRound keeps the tens part and floors the ones digit down to 0 or 5,
                         // so 1237 becomes 1235 and 1234 becomes 1230. Zero returns early and
                         // yields zero.
@@ -621,7 +621,7 @@ namespace w
                 }
                 // Unknown password types check the empty password. Only NoCheck, or an OK from the
                 // check dialog, grants access, and NoPassword only warns.
-                var mode = ag.GetPasswordCheckMode(password);
+                var mode = ClinicSettings.GetPasswordCheckMode(password);
                 bool returnValue = false;
 
                 switch (mode)
@@ -723,9 +723,9 @@ namespace w
                     if (DateTime.Compare(baseDate.AddYears(-num2), birthDate) < 0)
                         num2 += -1;
 
-                    if (num >= ag.GetAdultDay())
+                    if (num >= ClinicSettings.GetAdultDay())
                     {
-                        if (num2 < ag.GetGeriatricAge())
+                        if (num2 < ClinicSettings.GetGeriatricAge())
                         {
                             McKFrmType_Str = (string)global::g.kk.ablu();
                         }

@@ -453,7 +453,7 @@ namespace w
 
 		internal static int GetClinicNo()
 		{
-			return Conversions.ToInteger(ag.ё.GetClinicNumber());
+			return Conversions.ToInteger(ClinicSettings.ё.GetClinicNumber());
 		}
 
 		internal static decimal GetRoundValueByOutTax(decimal amount)

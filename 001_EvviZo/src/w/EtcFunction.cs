@@ -42,7 +42,7 @@ namespace w
 		/// </summary>
 		static internal int GetTax(decimal f, decimal i, decimal k)
 		{
-			ag.TaxType tax_type = ag.GetTaxType();
+			ClinicSettings.TaxType tax_type = ClinicSettings.GetTaxType();
 			int tax = 0;
 
 			// Returns 0 before the division when f is zero. The second check covers f and i that
@@ -62,53 +62,53 @@ namespace w
 
 			switch (tax_type) {
 				//内税
-				case ag.TaxType.InTax:
+				case ClinicSettings.TaxType.InTax:
 					// With tax included in the price, the tax part is cost * rate / (1 + rate).
 					// Example: 1100 at rate 0.10 gives 100.
-					decimal tax_in = tax_cost * ag.GetTaxRate() / (decimal.One + ag.GetTaxRate());
-					switch (ag.GetRoundTypeByInTax()) {
+					decimal tax_in = tax_cost * ClinicSettings.GetTaxRate() / (decimal.One + ClinicSettings.GetTaxRate());
+					switch (ClinicSettings.GetRoundTypeByInTax()) {
 						//四捨五入
-						case ag.RoundTypeByInTax.Round:
+						case ClinicSettings.RoundTypeByInTax.Round:
 							tax = Convert.ToInt32(Math.Round(tax_in, 0, MidpointRounding.AwayFromZero));
 							break;
 						//切り上げ
-						case ag.RoundTypeByInTax.RoundUp:
+						case ClinicSettings.RoundTypeByInTax.RoundUp:
 							tax = Convert.ToInt32(Math.Ceiling(tax_in));
 							break;
 						//切り捨て
-						case ag.RoundTypeByInTax.RoundDown:
+						case ClinicSettings.RoundTypeByInTax.RoundDown:
 							tax = Convert.ToInt32(Microsoft.VisualBasic.Conversion.Fix(tax_in));
 							break;
 					}
 					break;
 
 				//外税
-				case ag.TaxType.OutTax:
-					decimal tax_out = tax_cost * ag.GetTaxRate();
-					switch (ag.GetRoundTypeByOutTax()) {
+				case ClinicSettings.TaxType.OutTax:
+					decimal tax_out = tax_cost * ClinicSettings.GetTaxRate();
+					switch (ClinicSettings.GetRoundTypeByOutTax()) {
 						//四捨五入(10円単位)
-						case ag.RoundTypeByOutTax.Round_Ten:
+						case ClinicSettings.RoundTypeByOutTax.Round_Ten:
 							// Rounds to a whole multiple of ten, with halves going away from zero.
 							// Example: tax_out 345 gives 34.5, which rounds to 35, so tax is 350.
 							tax = Convert.ToInt32(Math.Round(tax_out / 10, 0, MidpointRounding.AwayFromZero) * 10);
 							break;
 						//切り捨て(10円単位)
-						case ag.RoundTypeByOutTax.RoundDown_Ten:
+						case ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
 							// Conversion.Fix truncates toward zero. Example: tax_out 349.9 gives
 							// 34.99, which truncates to 34, so tax is 340.
 							tax = Convert.ToInt32(Conversion.Fix(tax_out / 10) * 10);
 							break;
 						//四捨五入(1円単位)
-						case ag.RoundTypeByOutTax.Round_One:
+						case ClinicSettings.RoundTypeByOutTax.Round_One:
 							tax = Convert.ToInt32(Math.Round(tax_out, 0, MidpointRounding.AwayFromZero));
 							break;
 						//切り捨て(1円単位)
-						case ag.RoundTypeByOutTax.RoundDown_One:
+						case ClinicSettings.RoundTypeByOutTax.RoundDown_One:
 							tax = Convert.ToInt32(Conversion.Fix(tax_out));
 							break;
 
 						//税切せ5円
-						case ag.RoundTypeByOutTax.FiveRound:
+						case ClinicSettings.RoundTypeByOutTax.FiveRound:
 							// FiveRound keeps the tens part and rounds the ones part down to 0 or
 							// 5. Example: tax_out 127.8 gives tens 120, remainder 7.8,
 							// Fix(7.8/5)*5 = 5, so tax is 125.
@@ -384,7 +384,7 @@ namespace w
 		static internal string GetNewCustCsno()
 		{
 			string return_data = "";
-			int csno_digit = ag.GetCustNoDigit();
+			int csno_digit = ClinicSettings.GetCustNoDigit();
 
 			object value;
 

@@ -549,9 +549,9 @@ namespace w
         /// </summary>
         private void KarteKantenPanel_Load(object sender, EventArgs e)
         {
-            decimal taxRate = ag.GetTaxRate();
-            ag.TaxType taxType = ag.GetTaxType();
-            if (taxType == ag.TaxType.InTax)
+            decimal taxRate = ClinicSettings.GetTaxRate();
+            ClinicSettings.TaxType taxType = ClinicSettings.GetTaxType();
+            if (taxType == ClinicSettings.TaxType.InTax)
             {
                 // The rate is shown as a whole percent. Convert.ToInt32 rounds to even, so 0.08
                 // becomes 8 and 0.085 becomes 8.
@@ -737,8 +737,8 @@ namespace w
                 }
                 // Tax is added here only for tax-exclusive pricing. Any other tax type only rounds
                 // the net total to a whole unit.
-                ag.TaxType taxType = ag.GetTaxType();
-                if (taxType == ag.TaxType.OutTax)
+                ClinicSettings.TaxType taxType = ClinicSettings.GetTaxType();
+                if (taxType == ClinicSettings.TaxType.OutTax)
                 {
                     string code = Conversions.ToString(_rows[0][(string)global::g.kk.yhf()]);
                     // A code of null or a single character skips the tax step, and the total stays
@@ -752,14 +752,14 @@ namespace w
                             // Tax is applied to the gross and the result is truncated toward zero.
                             // Example: 1000 at rate 0.08 gives Fix(1080.00) = 1080, and 999 gives
                             // Fix(1078.92) = 1078.
-                            total = Conversion.Fix(total * (1m + ag.GetTaxRate()));
+                            total = Conversion.Fix(total * (1m + ClinicSettings.GetTaxRate()));
                         }
                         else if (Operators.CompareString(head, (string)global::g.kk.yhi(), false) == 0)
                         {
                             // The net is rounded half away from zero, and the tax part is computed
                             // separately by woo and then added. Any other leading character leaves
                             // the total without tax.
-                            total = Math.Round(total, MidpointRounding.AwayFromZero) + EvviZo.FormAccount.woo(total * ag.GetTaxRate());
+                            total = Math.Round(total, MidpointRounding.AwayFromZero) + EvviZo.FormAccount.woo(total * ClinicSettings.GetTaxRate());
                         }
                     }
                 }

@@ -25,7 +25,7 @@ namespace w
 			try {
 
 				// 特注細部オブジェクト[特注細部]-[細部種類]を取得
-				using (SqlDataAdapter SqlAda = new SqlDataAdapter(string.Concat(ag.SPECIAL_ORDER_VIEW, ac.w9, ""), ac.ConnectionString1)) {
+				using (SqlDataAdapter SqlAda = new SqlDataAdapter(string.Concat(ClinicSettings.SPECIAL_ORDER_VIEW, ac.w9, ""), ac.ConnectionString1)) {
 					DataTable tb = new DataTable();
 					SqlAda.Fill(tb);
 					// If the view returns no rows, Rows[0] throws; the catch swallows it and hxo
@@ -230,7 +230,7 @@ namespace w
 						}
 					case "特注細部注意文":
 						{
-							if (!ag.IsUse_ByAtteingSpecDetail()) {
+							if (!ClinicSettings.IsUse_ByAtteingSpecDetail()) {
 								// 注意文出力
 								e.Style = flex.Styles[hye];
 							}

@@ -38,7 +38,7 @@ namespace w
 			int insParam1 = Convert.ToInt32(hvk[(string)global::g.kk.ahwy()]);
 			int insParam2 = Convert.ToInt32(hvk[(string)global::g.kk.ahwx()]);
 			int insParam3 = Convert.ToInt32(hvk[(string)global::g.kk.ahww()]);
-			int max = ag.GetInsPaymentMaxByDay(hvz, insParam1, insParam2, insParam3);
+			int max = ClinicSettings.GetInsPaymentMaxByDay(hvz, insParam1, insParam2, insParam3);
 			if (payment > max)
 			{
 				payment = max;
@@ -75,7 +75,7 @@ namespace w
 			int insParam1 = Convert.ToInt32(hvk[(string)global::g.kk.ahwy()]);
 			int insParam2 = Convert.ToInt32(hvk[(string)global::g.kk.ahwx()]);
 			int insParam3 = Convert.ToInt32(hvk[(string)global::g.kk.ahww()]);
-			int max = ag.GetInsPaymentMaxByDay(hvz, insParam1, insParam2, insParam3);
+			int max = ClinicSettings.GetInsPaymentMaxByDay(hvz, insParam1, insParam2, insParam3);
 			if (payment > max)
 			{
 				payment = max;
@@ -139,9 +139,9 @@ namespace w
 		}
 
 		//保険負担分を除いた課税対象額の消費税額
-		private int CalcTaxAmount(ag.TaxType taxType, decimal insAmount)
+		private int CalcTaxAmount(ClinicSettings.TaxType taxType, decimal insAmount)
 		{
-			if (taxType == ag.TaxType.Free)
+			if (taxType == ClinicSettings.TaxType.Free)
 			{
 				return 0;
 			}
@@ -161,9 +161,9 @@ namespace w
 			decimal remain = taxable - insAmount * (taxable / total);
 			switch (taxType)
 			{
-				case ag.TaxType.InTax:
+				case ClinicSettings.TaxType.InTax:
 					return RoundTax(remain * hvt / (1 + hvt), taxType);
-				case ag.TaxType.OutTax:
+				case ClinicSettings.TaxType.OutTax:
 					return RoundTax(remain * hvt, taxType);
 				default:
 					return 0;
@@ -171,7 +171,7 @@ namespace w
 		}
 
 		//消費税の端数処理
-		private int RoundTax(decimal tax, ag.TaxType taxType)
+		private int RoundTax(decimal tax, ClinicSettings.TaxType taxType)
 		{
 			if (tax == 0)
 			{
@@ -181,37 +181,37 @@ namespace w
 			int ret = 0;
 			switch (taxType)
 			{
-				case ag.TaxType.InTax:
+				case ClinicSettings.TaxType.InTax:
 					switch (hvu)
 					{
-						case ag.RoundTypeByInTax.Round:
+						case ClinicSettings.RoundTypeByInTax.Round:
 							ret = Convert.ToInt32(Math.Round(tax, 0, MidpointRounding.AwayFromZero));
 							break;
-						case ag.RoundTypeByInTax.RoundUp:
+						case ClinicSettings.RoundTypeByInTax.RoundUp:
 							ret = Convert.ToInt32(Math.Ceiling(tax));
 							break;
-						case ag.RoundTypeByInTax.RoundDown:
+						case ClinicSettings.RoundTypeByInTax.RoundDown:
 							ret = Convert.ToInt32(Math.Truncate(tax));
 							break;
 					}
 					break;
-				case ag.TaxType.OutTax:
+				case ClinicSettings.TaxType.OutTax:
 					decimal tens = Math.Truncate(tax / 10) * 10;
 					switch (hvv)
 					{
-						case ag.RoundTypeByOutTax.Round_Ten:
+						case ClinicSettings.RoundTypeByOutTax.Round_Ten:
 							ret = Convert.ToInt32(Math.Round(tax / 10, 0, MidpointRounding.AwayFromZero) * 10);
 							break;
-						case ag.RoundTypeByOutTax.RoundDown_Ten:
+						case ClinicSettings.RoundTypeByOutTax.RoundDown_Ten:
 							ret = Convert.ToInt32(tens);
 							break;
-						case ag.RoundTypeByOutTax.Round_One:
+						case ClinicSettings.RoundTypeByOutTax.Round_One:
 							ret = Convert.ToInt32(Math.Round(tax, 0, MidpointRounding.AwayFromZero));
 							break;
-						case ag.RoundTypeByOutTax.RoundDown_One:
+						case ClinicSettings.RoundTypeByOutTax.RoundDown_One:
 							ret = Convert.ToInt32(Math.Truncate(tax));
 							break;
-						case ag.RoundTypeByOutTax.FiveRound:
+						case ClinicSettings.RoundTypeByOutTax.FiveRound:
 							ret = Convert.ToInt32(Math.Truncate((tax - tens) / 5) * 5 + tens);
 							break;
 					}
@@ -470,11 +470,11 @@ namespace w
 
 				if (hokenyaBango != "")
 				{
-					string insId = ag.GetInsIdFromPlanCode(hokenyaBango);
+					string insId = ClinicSettings.GetInsIdFromPlanCode(hokenyaBango);
 					if (insId != "")
 					{
 
-						aho = ag.GetInsRyokinNoFromPlanCode(hokenyaBango);
+						aho = ClinicSettings.GetInsRyokinNoFromPlanCode(hokenyaBango);
 
 						if (!(Information.IsNumeric(aho) && (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(aho) >= 1 && Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(aho) <= 5)))
 						{

@@ -60,10 +60,10 @@ namespace w
 		private string hvp;
 		private string hvq;
 		private int hvr;
-		private ag.TaxType hvs;
+		private ClinicSettings.TaxType hvs;
 		private decimal hvt;
-		private ag.RoundTypeByInTax hvu;
-		private ag.RoundTypeByOutTax hvv;
+		private ClinicSettings.RoundTypeByInTax hvu;
+		private ClinicSettings.RoundTypeByOutTax hvv;
 		private ac.InsuranceType hvw;
 		private int hvx;
 		private string hvy;

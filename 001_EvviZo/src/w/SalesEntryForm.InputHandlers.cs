@@ -551,7 +551,7 @@ namespace w
             }
 
             string roundingMode;
-            if (hvs == ag.TaxType.OutTax)
+            if (hvs == ClinicSettings.TaxType.OutTax)
             {
                 if (hvz.Length > 0)
                 {

@@ -55,7 +55,7 @@ namespace w {
                 bool flag2 = Conversions.ToBoolean(detailRow[(string)global::g.kk.zik()]);
                 bool flag3 = Conversions.ToBoolean(detailRow[(string)global::g.kk.zil()]);
                 string specDetail;
-                if (ag.IsUse_ByAtteingSpecDetail())
+                if (ClinicSettings.IsUse_ByAtteingSpecDetail())
                 {
                     specDetail = Conversions.ToString(detailRow[(string)global::g.kk.aefw()]);
                 }
@@ -305,7 +305,7 @@ namespace w {
                 int maxByDay;
                 if (insType == (string)global::g.kk.yhg() || insType == (string)global::g.kk.yhh())
                 {
-                    maxByDay = ag.GetInsPaymentMaxByDay(hvz, value1, value2, value3);
+                    maxByDay = ClinicSettings.GetInsPaymentMaxByDay(hvz, value1, value2, value3);
                 }
                 else
                 {

@@ -481,8 +481,8 @@ namespace w
 			hvq = "";
 			hvr = 0;
 			hvt = 0.1m;
-			hvu = ag.RoundTypeByInTax.Round;
-			hvv = ag.RoundTypeByOutTax.Round_One;
+			hvu = ClinicSettings.RoundTypeByInTax.Round;
+			hvv = ClinicSettings.RoundTypeByOutTax.Round_One;
 			hvx = -1;
 			hvy = "";
 			hvz = "";
@@ -638,7 +638,7 @@ namespace w
 					}
 				}
 				
-				if (ag.q())
+				if (ClinicSettings.q())
 				{
 					decimal precent = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.aleb()]);
 					decimal value = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.alec()]);
@@ -651,7 +651,7 @@ namespace w
 					}
 				}
 				
-				if (ag.xkf())
+				if (ClinicSettings.xkf())
 				{
 					functionReturnValue = true;
 				}
@@ -666,7 +666,7 @@ namespace w
 		
 		/// <summary>
 		/// Reloads the form's data and then the shared settings. The insurance info and plan loads
-		/// run twice, once on each side of ag.O(); keep that order when changing this sequence.
+		/// run twice, once on each side of ClinicSettings.O(); keep that order when changing this sequence.
 		/// </summary>
 		private void xU()
 		{
@@ -674,21 +674,21 @@ namespace w
 			wjd();
 			wja();
 			
-			ag.rsz();
-			ag.rta();
-			ag.LoadSpecAccntSettingFromDB();
-			ag.LoadCreditCardFromDB();
-			ag.LoadInsInfo();
-			ag.LoadInsPlan();
-			ag.O();
-			ag.LoadInsInfo();
-			ag.LoadInsPlan();
-			ag.W();
+			ClinicSettings.rsz();
+			ClinicSettings.rta();
+			ClinicSettings.LoadSpecAccntSettingFromDB();
+			ClinicSettings.LoadCreditCardFromDB();
+			ClinicSettings.LoadInsInfo();
+			ClinicSettings.LoadInsPlan();
+			ClinicSettings.O();
+			ClinicSettings.LoadInsInfo();
+			ClinicSettings.LoadInsPlan();
+			ClinicSettings.W();
 		}
 		
-		private ag.TaxType wiw()
+		private ClinicSettings.TaxType wiw()
 		{
-			ag.TaxType functionReturnValue = ag.TaxType.InTax;
+			ClinicSettings.TaxType functionReturnValue = ClinicSettings.TaxType.InTax;
 			try
 			{
 				int SummaryInTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.abau()]);
@@ -696,7 +696,7 @@ namespace w
 				// detail lines are inspected instead, starting from the configured tax type.
 				if (SummaryInTax == 0)
 				{
-					functionReturnValue = ag.GetTaxType();
+					functionReturnValue = ClinicSettings.GetTaxType();
 					foreach (System.Data.DataRow dr in hvl.Rows)
 					{
 						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[(string)global::g.kk.zij()]))
@@ -711,11 +711,11 @@ namespace w
 								// out-tax.
 								if (decimal.Compare(taxAmt, taxRate) == 0)
 								{
-									functionReturnValue = ag.TaxType.InTax;
+									functionReturnValue = ClinicSettings.TaxType.InTax;
 								}
 								else
 								{
-									functionReturnValue = ag.TaxType.OutTax;
+									functionReturnValue = ClinicSettings.TaxType.OutTax;
 								}
 								break;
 							}
@@ -733,11 +733,11 @@ namespace w
 					// catch, which leaves the in-tax default.
 					if (SummaryInTax == checked(charge_TotalAmt - deductionAmt))
 					{
-						functionReturnValue = ag.TaxType.InTax;
+						functionReturnValue = ClinicSettings.TaxType.InTax;
 					}
 					else
 					{
-						functionReturnValue = ag.TaxType.OutTax;
+						functionReturnValue = ClinicSettings.TaxType.OutTax;
 					}
 				}
 			}
@@ -752,12 +752,12 @@ namespace w
 		/// Works out the tax rate used on this sale from its stored totals and snaps it to 10%, 8%
 		/// or 5%; a rate outside those bands keeps the configured rate.
 		/// </summary>
-		private decimal a(ag.TaxType taxType)
+		private decimal a(ClinicSettings.TaxType taxType)
 		{
-			decimal functionReturnValue = ag.GetTaxRate();
+			decimal functionReturnValue = ClinicSettings.GetTaxRate();
 			try
 			{
-				if (taxType == ag.TaxType.InTax | taxType == ag.TaxType.OutTax)
+				if (taxType == ClinicSettings.TaxType.InTax | taxType == ClinicSettings.TaxType.OutTax)
 				{
 					decimal taxIn = 0;
 					decimal taxFree = 0;
@@ -788,8 +788,8 @@ namespace w
 						if (decimal.Compare(taxTotal, 0) > 0)
 						{
 							decimal _summaryInTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[global::g.kk.abat()]);
-							decimal caclTaxRate = ag.GetTaxRate();
-							if (taxType == ag.TaxType.OutTax)
+							decimal caclTaxRate = ClinicSettings.GetTaxRate();
+							if (taxType == ClinicSettings.TaxType.OutTax)
 							{
 								// For added tax the rate is tax over the net base, e.g. 760 / 7600
 								// = 0.10.
@@ -819,15 +819,15 @@ namespace w
 						}
 						else
 						{
-							functionReturnValue = ag.GetTaxRate();
+							functionReturnValue = ClinicSettings.GetTaxRate();
 						}
 					}
 					else
 					{
-						functionReturnValue = ag.GetTaxRate();
+						functionReturnValue = ClinicSettings.GetTaxRate();
 					}
 				}
-				else if (taxType == ag.TaxType.Free)
+				else if (taxType == ClinicSettings.TaxType.Free)
 				{
 					functionReturnValue = 0;
 				}
@@ -900,12 +900,12 @@ namespace w
 					// result at 0.
 					switch (hvs)
 					{
-						case ag.TaxType.InTax:
+						case ClinicSettings.TaxType.InTax:
 							functionReturnValue = a(percent);
 							break;
 						
-						case ag.TaxType.Free:
-						case ag.TaxType.OutTax:
+						case ClinicSettings.TaxType.Free:
+						case ClinicSettings.TaxType.OutTax:
 							functionReturnValue = CalcOutTaxShare(percent);
 							break;
 					}
@@ -914,12 +914,12 @@ namespace w
 				{
 					switch (hvs)
 					{
-						case ag.TaxType.InTax:
+						case ClinicSettings.TaxType.InTax:
 							functionReturnValue = hze(percent);
 							break;
 						
-						case ag.TaxType.OutTax:
-						case ag.TaxType.Free:
+						case ClinicSettings.TaxType.OutTax:
+						case ClinicSettings.TaxType.Free:
 							functionReturnValue = x(percent);
 							break;
 					}

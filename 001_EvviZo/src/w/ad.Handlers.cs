@@ -203,7 +203,7 @@ namespace w
                 MessageBox.Show((string)global::g.kk.awue() + path + (string)global::g.kk.aemd(), (string)global::g.kk.acio(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                 return;
             }
-            string url = ag.GetInsOnlineClameUrlPre(ac.InsuranceType.PetAndFamily);
+            string url = ClinicSettings.GetInsOnlineClameUrlPre(ac.InsuranceType.PetAndFamily);
             Cursor = Cursors.WaitCursor;
             Enabled = false;
             Application.Idle += on_idle_check_web;

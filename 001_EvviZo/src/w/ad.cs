@@ -1223,7 +1223,7 @@ namespace w
             lbl_msg2_cap.Visible = true;
             lbl_url_pf.Visible = true;
             lbl_url_yahoo.Visible = true;
-            if (ag.xks())
+            if (ClinicSettings.xks())
             {
                 global::w.EtcFunction.rqk = (string)global::g.kk.awtl();
                 global::w.EtcFunction.rql = (string)global::g.kk.awtm();

@@ -11,7 +11,7 @@ using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 namespace w
 {
-    internal partial class ag
+    internal partial class ClinicSettings
     {
         /// <summary>
         /// Looks up one key in the settings text from xkr() and returns the trimmed text after the
@@ -664,7 +664,7 @@ namespace w
 
         /// <summary>
         /// Returns false for the Light and Standard editions. Network, Professional and Enterprise
-        /// read a registry value under ag.rsq, with a default of ylh(), and return true only when
+        /// read a registry value under ClinicSettings.rsq, with a default of ylh(), and return true only when
         /// it equals zaf(). Product types not listed, such as Trial, keep false.
         /// </summary>
         internal static bool xkf()
@@ -679,7 +679,7 @@ namespace w
                 case ac.ProductType.Network:
                 case ac.ProductType.Professional:
                 case ac.ProductType.Enterprise:
-                    enabled = Operators.CompareString(global::w.EtcFunction.GetRegValue(ag.rsq, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()), (string)global::g.kk.zaf(), false) == 0;
+                    enabled = Operators.CompareString(global::w.EtcFunction.GetRegValue(ClinicSettings.rsq, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()), (string)global::g.kk.zaf(), false) == 0;
                     break;
             }
             bool result = enabled;
@@ -694,8 +694,8 @@ namespace w
         {
             get
             {
-                string source = (string)global::g.kk.aaao() + ag.b_ + (string)global::g.kk.aaap() + ag.rsp;
-                string text = (string)global::g.kk.aaaq() + source + (string)global::g.kk.aaar() + ag.rsm + (string)global::g.kk.aaas() + ag.rsn + (string)global::g.kk.aaat() + ag.rsl + (string)global::g.kk.yqa();
+                string source = (string)global::g.kk.aaao() + ClinicSettings.b_ + (string)global::g.kk.aaap() + ClinicSettings.rsp;
+                string text = (string)global::g.kk.aaaq() + source + (string)global::g.kk.aaar() + ClinicSettings.rsm + (string)global::g.kk.aaas() + ClinicSettings.rsn + (string)global::g.kk.aaat() + ClinicSettings.rsl + (string)global::g.kk.yqa();
                 string value = text;
                 string result = value;
                 return result;
@@ -706,18 +706,18 @@ namespace w
         {
             get
             {
-                string value = global::w.EtcFunction.GetRegValue(ag.rsq, (string)global::g.kk.aaan(), "");
+                string value = global::w.EtcFunction.GetRegValue(ClinicSettings.rsq, (string)global::g.kk.aaan(), "");
                 return value;
             }
         }
 
         /// <summary>
-        /// Loads the cached section into ag.rss on first use. After that, a null check alone
+        /// Loads the cached section into ClinicSettings.rss on first use. After that, a null check alone
         /// decides whether to reload, so an empty string cached after a failed read is not retried.
         /// </summary>
         internal static bool xkh()
         {
-            if (ag.rss == null)
+            if (ClinicSettings.rss == null)
             {
                 xkt();
             }
@@ -728,17 +728,17 @@ namespace w
 
         internal static void xkt()
         {
-            r(ag.rsr);
+            r(ClinicSettings.rsr);
         }
 
         /// <summary>
-        /// Fills ag.rss with the lines of the given section, using the same rules as M(). ag.rss is
+        /// Fills ClinicSettings.rss with the lines of the given section, using the same rules as M(). ClinicSettings.rss is
         /// set to an empty string at the start, so a failure leaves it empty rather than null, and
         /// the data is not reloaded later.
         /// </summary>
         private static void r(string section)
         {
-            ag.rss = "";
+            ClinicSettings.rss = "";
             if (section.StartsWith((string)global::g.kk.zjk()) == false)
             {
                 section = (string)global::g.kk.zjk() + section;
@@ -778,7 +778,7 @@ namespace w
             }
             if (Operators.CompareString(settings, "", false) == 0)
             {
-                ag.rss = "";
+                ClinicSettings.rss = "";
             }
             else
             {
@@ -799,26 +799,26 @@ namespace w
                         {
                             continue;
                         }
-                        ag.rss = ag.rss + line + (string)global::g.kk.ypq();
+                        ClinicSettings.rss = ClinicSettings.rss + line + (string)global::g.kk.ypq();
                     }
                 }
                 else
                 {
-                    ag.rss = "";
+                    ClinicSettings.rss = "";
                 }
             }
         }
 
         /// <summary>
-        /// Key lookup within the cached ag.rss. The caller must have filled the cache first, as
+        /// Key lookup within the cached ClinicSettings.rss. The caller must have filled the cache first, as
         /// xkh() does; otherwise an empty string is returned.
         /// </summary>
         internal static string E(string key)
         {
             string value = "";
-            if (Operators.CompareString(ag.rss, "", false) != 0)
+            if (Operators.CompareString(ClinicSettings.rss, "", false) != 0)
             {
-                string[] lines = Strings.Split(ag.rss, (string)global::g.kk.ypq(), -1, CompareMethod.Binary);
+                string[] lines = Strings.Split(ClinicSettings.rss, (string)global::g.kk.ypq(), -1, CompareMethod.Binary);
                 try
                 {
                     string[] items = lines;
@@ -857,7 +857,7 @@ namespace w
 
         /// <summary>
         /// Returns false at once for Light, Standard and Trial, before d() is consulted or the
-        /// table is loaded. Otherwise it reads a boolean column from the first row of ag.rrx,
+        /// table is loaded. Otherwise it reads a boolean column from the first row of ClinicSettings.rrx,
         /// loading it on first use. A missing row, a missing column or a null value gives false.
         /// </summary>
         internal static bool xkj()
@@ -874,11 +874,11 @@ namespace w
             {
                 try
                 {
-                    if (ag.rrx == null)
+                    if (ClinicSettings.rrx == null)
                     {
                         LoadNdFromDB();
                     }
-                    enabled = Conversions.ToBoolean(ag.rrx.Rows[0][(string)global::g.kk.aaaj()]);
+                    enabled = Conversions.ToBoolean(ClinicSettings.rrx.Rows[0][(string)global::g.kk.aaaj()]);
                 }
                 catch (Exception caught)
                 {
@@ -896,7 +896,7 @@ namespace w
         }
 
         /// <summary>
-        /// Reads one column from the first row of ag.rrx. Any error, including an empty table,
+        /// Reads one column from the first row of ClinicSettings.rrx. Any error, including an empty table,
         /// gives the ylh() default.
         /// </summary>
         internal static string rth()
@@ -904,11 +904,11 @@ namespace w
             string value = (string)global::g.kk.ylh();
             try
             {
-                if (ag.rrx == null)
+                if (ClinicSettings.rrx == null)
                 {
                     LoadNdFromDB();
                 }
-                value = Conversions.ToString(ag.rrx.Rows[0][(string)global::g.kk.aaai()]);
+                value = Conversions.ToString(ClinicSettings.rrx.Rows[0][(string)global::g.kk.aaai()]);
             }
             catch (Exception caught)
             {
@@ -936,7 +936,7 @@ namespace w
         }
 
         /// <summary>
-        /// Replaces ag.rsu with a new table and fills it from the database. Because the table is
+        /// Replaces ClinicSettings.rsu with a new table and fills it from the database. Because the table is
         /// assigned before the query runs, a failed load leaves an empty non-null table, and
         /// callers that check for null will not retry.
         /// </summary>
@@ -951,7 +951,7 @@ namespace w
                     connection.Open();
                     SqlCommand command = connection.CreateCommand();
                     command.CommandText = (string)global::g.kk.aaah() + ac.wS + (string)global::g.kk.yqa();
-                    ag.rsu.Load((System.Data.IDataReader)command.ExecuteReader());
+                    ClinicSettings.rsu.Load((System.Data.IDataReader)command.ExecuteReader());
                 }
                 finally
                 {
@@ -970,7 +970,7 @@ namespace w
 
         /// <summary>
         /// Editions below Network return false. For the others, a boolean column in the first row
-        /// of ag.rsu decides; on machines other than the server PC, a registry value equal to ylh()
+        /// of ClinicSettings.rsu decides; on machines other than the server PC, a registry value equal to ylh()
         /// can also turn it off. The registry default is zaf(), so a missing value keeps it on.
         /// </summary>
         internal static bool xkq()
@@ -988,13 +988,13 @@ namespace w
                     case ac.ProductType.Professional:
                     case ac.ProductType.Enterprise:
                         {
-                            if (ag.rsu == null)
+                            if (ClinicSettings.rsu == null)
                             {
                                 xkv();
                             }
-                            // An empty ag.rsu makes Rows[0] throw; the catch then leaves enabled
+                            // An empty ClinicSettings.rsu makes Rows[0] throw; the catch then leaves enabled
                             // as false.
-                            enabled = Conversions.ToBoolean(ag.rsu.Rows[0][(string)global::g.kk.aaae()]);
+                            enabled = Conversions.ToBoolean(ClinicSettings.rsu.Rows[0][(string)global::g.kk.aaae()]);
                             if (enabled == true && global::w.EtcFunction.IsServerPC() == false)
                             {
                                 string registryValue = global::w.EtcFunction.GetRegValue((string)global::g.kk.aaaf(), (string)global::g.kk.aaag(), (string)global::g.kk.zaf());
@@ -1023,14 +1023,14 @@ namespace w
             string value = "";
             try
             {
-                if (ag.rsu == null)
+                if (ClinicSettings.rsu == null)
                 {
                     xkv();
                 }
                 // DataTable.Select uses filter-expression syntax, and the integer id is appended
                 // as plain text. If no row matches, rows[0] throws and the method returns an empty
                 // string.
-                DataRow[] rows = ag.rsu.Select((string)global::g.kk.aaab() + (Conversions.ToString(id)));
+                DataRow[] rows = ClinicSettings.rsu.Select((string)global::g.kk.aaab() + (Conversions.ToString(id)));
                 string text = Conversions.ToString(rows[0][(string)global::g.kk.aaac()]);
                 string[] parts = Strings.Split(text, (string)global::g.kk.ypl(), -1, CompareMethod.Binary);
                 if (text.Length >= 3)
@@ -1057,11 +1057,11 @@ namespace w
             string value = "";
             try
             {
-                if (ag.rsu == null)
+                if (ClinicSettings.rsu == null)
                 {
                     xkv();
                 }
-                DataRow[] rows = ag.rsu.Select((string)global::g.kk.aaab() + (Conversions.ToString(id)));
+                DataRow[] rows = ClinicSettings.rsu.Select((string)global::g.kk.aaab() + (Conversions.ToString(id)));
                 value = Conversions.ToString(rows[0][(string)global::g.kk.aaac()]);
             }
             catch (Exception caught)

@@ -6,7 +6,7 @@ namespace w
 {
     // The option switches and settings the screens read, in the shape of their siblings in ag: those of the
     // settings text (OptionOn, t) and the flag columns of the clinic option row.
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
         // EPARK reception list instead of the plain visitor list.
         internal static bool xje()
@@ -147,7 +147,7 @@ namespace w
         private static bool ClinicOptionFlag(string column)
         {
             LoadClinicOptionFromDB();
-            DataTable table = ag.ё.GetOptionTable();
+            DataTable table = ClinicSettings.ё.GetOptionTable();
             if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
             {
                 return false;

@@ -5,8 +5,8 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    // The rest of w.ag: its tables and names, and members its callers use.
-    internal static partial class ag
+    // The rest of w.ClinicSettings: its tables and names, and members its callers use.
+    internal static partial class ClinicSettings
     {
         // Master and setting tables, filled by the Load methods (the pet tables are those of
         // ClinicSettings.cs, read here under their other names).
@@ -116,14 +116,14 @@ namespace w
         }
 
         /// <summary>
-        /// Loads the clinic's option settings (see ag.ё.LoadClinicOption).
+        /// Loads the clinic's option settings (see ClinicSettings.ё.LoadClinicOption).
         /// </summary>
         internal static void LoadClinicOptionFromDB()
         {
             ё.LoadClinicOption();
         }
 
-        // The Regius and VitaCR output settings are records 3 and 4 of ag.ё (same order as ag.cs).
+        // The Regius and VitaCR output settings are records 3 and 4 of ClinicSettings.ё (same order as ClinicSettings.cs).
         internal static string GetRegiusOutputPath()
         {
             return ё.GetRecord3Path();

@@ -194,7 +194,7 @@ namespace EvviZo
 
             // A carry-over balance has priority over a deposit or unpaid amount. A positive nsi
             // gets the prefix, while zero or a negative value is shown without it.
-            if (global::w.ag.IsCarryOver())
+            if (global::w.ClinicSettings.IsCarryOver())
 			{
 				fields[(string)global::g.kk.alnt()].Value = global::g.kk.alnu();
 				fields[(string)global::g.kk.alns()].Value = (nsi <= 0m ? "" : (string)global::g.kk.yif()) + nsi.ToString((string)global::g.kk.yie());
@@ -202,24 +202,24 @@ namespace EvviZo
             }
 			else if (nsi > 0m)
 			{
-				fields[(string)global::g.kk.alnt()].Value = global::w.ag.GetDepositTitle();
+				fields[(string)global::g.kk.alnt()].Value = global::w.ClinicSettings.GetDepositTitle();
 				fields[(string)global::g.kk.alns()].Value = nsi.ToString((string)global::g.kk.yie());
 
             }
 			else if (nsq > 0m || nsr)
 			{
-				fields[(string)global::g.kk.alnt()].Value = global::w.ag.GetUnpaidTitle();
+				fields[(string)global::g.kk.alnt()].Value = global::w.ClinicSettings.GetUnpaidTitle();
 				fields[(string)global::g.kk.alns()].Value = nsq.ToString((string)global::g.kk.yie());
 
             }
 			else
 			{
-				fields[(string)global::g.kk.alnt()].Value = global::w.ag.GetDepositTitle();
+				fields[(string)global::g.kk.alnt()].Value = global::w.ClinicSettings.GetDepositTitle();
 				fields[(string)global::g.kk.alns()].Value = 0.ToString((string)global::g.kk.yie());
 
             }
 
-            switch (global::w.ag.GetSpecSheetFormat())
+            switch (global::w.ClinicSettings.GetSpecSheetFormat())
 			{
 				case 0:
 					{
@@ -376,7 +376,7 @@ namespace EvviZo
 				fields[(string)global::g.kk.almv()].Visible = true;
 				fields[(string)global::g.kk.almv()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almw()].Visible = true;
-				fields[(string)global::g.kk.almw()].ForeColor = global::w.ag.xja();
+				fields[(string)global::g.kk.almw()].ForeColor = global::w.ClinicSettings.xja();
 				fields[(string)global::g.kk.almw()].Value = (string)global::g.kk.yif() + nsc.ToString((string)global::g.kk.yie());
 				fields[(string)global::g.kk.almx()].Visible = true;
 				fields[(string)global::g.kk.almx()].Value = global::g.kk.yjo();
@@ -431,11 +431,11 @@ namespace EvviZo
 			{
 				fields[(string)global::g.kk.almn()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almo()].Value = (string)global::g.kk.yif() + nsc.ToString((string)global::g.kk.yie());
-				fields[(string)global::g.kk.almo()].ForeColor = global::w.ag.xja();
+				fields[(string)global::g.kk.almo()].ForeColor = global::w.ClinicSettings.xja();
 
             }
 			fields[(string)global::g.kk.almr()].Value = nse.ToString((string)global::g.kk.yie());
-			switch (global::w.ag.GetDispTypeTotalPrice())
+			switch (global::w.ClinicSettings.GetDispTypeTotalPrice())
 			{
 				case 0:
 					{
@@ -451,7 +451,7 @@ namespace EvviZo
 						{
 							// Without a row in nsv, the rate from GetTaxRate is treated as a
 							// fraction and turned into a percentage. For example, 0.1 becomes 10.
-							taxRate = global::w.ag.GetTaxRate() * new decimal(100L);
+							taxRate = global::w.ClinicSettings.GetTaxRate() * new decimal(100L);
 							taxRateText = taxRate.ToString((string)global::g.kk.yfx());
 
                         }
@@ -512,7 +512,7 @@ namespace EvviZo
 				fields[(string)global::g.kk.almx()].Visible = true;
 				fields[(string)global::g.kk.almx()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almy()].Visible = true;
-				fields[(string)global::g.kk.almy()].ForeColor = global::w.ag.xja();
+				fields[(string)global::g.kk.almy()].ForeColor = global::w.ClinicSettings.xja();
 				fields[(string)global::g.kk.almy()].Value = (string)global::g.kk.yif() + nsc.ToString((string)global::g.kk.yie());
 				fields[(string)global::g.kk.almz()].Visible = true;
 				fields[(string)global::g.kk.almz()].Value = global::g.kk.yjo();
@@ -608,7 +608,7 @@ namespace EvviZo
 			string paper = paperSize;
 			if (Operators.CompareString(paper, global::w.ac.A4PORT, false) == 0)
 			{
-				PointF adjustA4 = global::w.ag.GetPrintAjust_SpecAndReceiptA4();
+				PointF adjustA4 = global::w.ClinicSettings.GetPrintAjust_SpecAndReceiptA4();
 				// Centres the report horizontally on a 210 mm wide sheet. The report width is
 				// divided by 56.7, about the number of twips in a millimetre, to get millimetres.
 				// A report 10206 twips wide is 180 mm, giving (210 - 180) / 2 = 15 mm plus the
@@ -636,7 +636,7 @@ namespace EvviZo
             }
 			else if (Operators.CompareString(paper, global::w.ac.B5PORT, false) == 0 || Operators.CompareString(paper, global::w.ac.B6LAND, false) == 0)
 			{
-				PointF adjustB5B6 = global::w.ag.GetPrintAjust_SpecAndReceiptB5B6();
+				PointF adjustB5B6 = global::w.ClinicSettings.GetPrintAjust_SpecAndReceiptB5B6();
                 // Same centring as A4, but against a 182 mm width, which is used for both B5
                 // portrait and B6 landscape.
                 marginMm.Left_mm = (182d - (reportWidth / 56.7d)) / 2d + (double)adjustB5B6.X;

@@ -7,7 +7,7 @@ namespace w
 {
     // Device settings: the rewritable-card unit (ABS1231) of the customer screen and the card dialogs, and the
     // caller-ID devices the main window's serial handlers read.
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
         // The rewritable-card settings the master program keeps (its card settings screen): the
         // first row of the card corner table.

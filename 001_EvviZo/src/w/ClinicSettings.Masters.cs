@@ -8,16 +8,16 @@ namespace w
     // The masters under the names the screens call them by: the main window's loaders (MDIParentStart.LoadMasterData),
     // the staff list of the e-karte's print dialogs, the insurer and plan names of a plan code, and the customer
     // screen's start checks of the database.
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
         internal static void LoadReserveOptionFromDB()
         {
-            ag.ё.LoadClinicOption();
+            ClinicSettings.ё.LoadClinicOption();
         }
 
         internal static void LoadDeadLost()
         {
-            ag.ё.LoadDeadLost();
+            ClinicSettings.ё.LoadDeadLost();
         }
 
         // The name the e-karte's print dialogs (FormPrintSettingCertificate, DialogPrintSettingBloodCerti) use for the

@@ -1,8 +1,8 @@
 namespace w
 {
-	// Members the screens call whose work no piece of w.ag holds: each throws NotSupportedException with its name.
+	// Members the screens call whose work no piece of w.ClinicSettings holds: each throws NotSupportedException with its name.
 	// The comments name the callers.
-	internal static partial class ag
+	internal static partial class ClinicSettings
 	{
 		// The e-karte screen (FormConsultHistory): rsw is set when the masters changed since the karte last read them
 		// (xkw checks; the karte clears it after reloading).
@@ -55,7 +55,7 @@ namespace w
 			throw new System.NotSupportedException("w.ag.xka");
 		}
 
-		// The texts of the accounting print and the journal tool launch (which names w.ag
+		// The texts of the accounting print and the journal tool launch (which names w.ClinicSettings
 		// cls_Glb); those of the insurance calculation's message are written.
 		internal static string const_Landscape { get { throw new System.NotSupportedException("w.ag.const_Landscape"); } }
 		internal static string const_Color { get { throw new System.NotSupportedException("w.ag.const_Color"); } }

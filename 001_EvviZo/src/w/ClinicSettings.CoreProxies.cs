@@ -3,9 +3,9 @@ using System.Drawing;
 
 namespace w
 {
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
-        // ag.ё: the names ag's members call, joined to the bodies ag holds under readable
+        // ClinicSettings.ё: the names ClinicSettings' members call, joined to the bodies ag holds under readable
         // names (same order and types).
         internal partial class ё
         {

@@ -11,7 +11,7 @@ using Microsoft.Win32;
 
 namespace w
 {
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
         /// <summary>
         /// 動物種類に関連する性格のリストを取得する
@@ -122,7 +122,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadBloodEval()
         {
-            ag.ё.bbek();
+            ClinicSettings.ё.bbek();
         }
 
         /// <summary>
@@ -131,7 +131,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadBloodFinding()
         {
-            ag.ё.bbel();
+            ClinicSettings.ё.bbel();
         }
 
         /// <summary>
@@ -171,7 +171,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetAdultDay()
         {
-            return ag.ё.bbem();
+            return ClinicSettings.ё.bbem();
         }
 
 
@@ -182,7 +182,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetGeriatricAge()
         {
-            return ag.ё.bben();
+            return ClinicSettings.ё.bben();
         }
 
         /// <summary>
@@ -192,7 +192,7 @@ namespace w
         /// <remarks></remarks>
         public static int[] GetPrtSetting_BloodExam()
         {
-            return ag.ё.bbeo();
+            return ClinicSettings.ё.bbeo();
         }
 
         /// <summary>
@@ -212,7 +212,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_Postcode()
         {
-            return ag.ё.bbep();
+            return ClinicSettings.ё.bbep();
         }
 
         /// <summary>
@@ -222,7 +222,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_AddrName()
         {
-            return ag.ё.bbeq();
+            return ClinicSettings.ё.bbeq();
         }
 
         /// <summary>
@@ -232,7 +232,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowDivideLine()
         {
-            return ag.ё.bber();
+            return ClinicSettings.ё.bber();
         }
 
         /// <summary>
@@ -242,7 +242,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_Contents()
         {
-            return ag.ё.bbes();
+            return ClinicSettings.ё.bbes();
         }
 
         /// <summary>
@@ -252,7 +252,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowClinicName_PostCard()
         {
-            return ag.ё.bbet();
+            return ClinicSettings.ё.bbet();
         }
 
         /// <summary>
@@ -262,7 +262,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_ClinicLogo()
         {
-            return ag.ё.bbeu();
+            return ClinicSettings.ё.bbeu();
         }
 
         /// <summary>
@@ -272,7 +272,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowPostpaid()
         {
-            return ag.ё.bbev();
+            return ClinicSettings.ё.bbev();
         }
 
         /// <summary>
@@ -282,7 +282,7 @@ namespace w
         /// <remarks></remarks>
         public static Image GetImgPostpaid()
         {
-            return ag.ё.bbew();
+            return ClinicSettings.ё.bbew();
         }
 
         /// <summary>
@@ -291,7 +291,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadInsInfo()
         {
-            ag.ё.bbex();
+            ClinicSettings.ё.bbex();
         }
 
         /// <summary>
@@ -300,7 +300,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadInsPlan()
         {
-            ag.ё.bbey();
+            ClinicSettings.ё.bbey();
         }
 
         /// <summary>
@@ -310,7 +310,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetInsInfoDataTable()
         {
-            return ag.ё.bbez();
+            return ClinicSettings.ё.bbez();
         }
 
         /// <summary>
@@ -320,7 +320,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetInsPlanDataTable()
         {
-            return ag.ё.bbfa();
+            return ClinicSettings.ё.bbfa();
         }
 
         /// <summary>
@@ -331,7 +331,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsClinicCodeFromPlancode(string plan_code)
         {
-            return ag.ё.bbhg(plan_code);
+            return ClinicSettings.ё.bbhg(plan_code);
         }
 
         /// <summary>
@@ -342,7 +342,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetInsCoverageRage(string plan_code)
         {
-            return ag.ё.bbhh(plan_code);
+            return ClinicSettings.ё.bbhh(plan_code);
         }
 
         /// <summary>
@@ -353,7 +353,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseInsWebApproval(string plan_code)
         {
-            return ag.ё.bbhi(plan_code);
+            return ClinicSettings.ё.bbhi(plan_code);
         }
 
         /// <summary>
@@ -364,7 +364,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseInsWebApproval(ac.InsuranceType ins_type)
         {
-            return ag.ё.υ(ins_type);
+            return ClinicSettings.ё.υ(ins_type);
         }
 
         /// <summary>
@@ -479,7 +479,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsClinicCode_Anicom()
         {
-            return ag.ё.bbfb();
+            return ClinicSettings.ё.bbfb();
         }
 
         /// <summary>
@@ -488,7 +488,7 @@ namespace w
         /// <returns>アイペット医療施設コード</returns>
         public static string GetInsClinicCode_IPet()
         {
-            return ag.ё.bbfc();
+            return ClinicSettings.ё.bbfc();
         }
 
         /// <summary>
@@ -497,7 +497,7 @@ namespace w
         /// <returns></returns>
         public static string GetInsClinicCode_PF()
         {
-            return ag.ё.bbfd();
+            return ClinicSettings.ё.bbfd();
         }
 
         /// <summary>
@@ -506,7 +506,7 @@ namespace w
         /// <returns>病院担当者情報</returns>
         public static string GetIPetAttending()
         {
-            return ag.ё.bbfe();
+            return ClinicSettings.ё.bbfe();
         }
 
         /// <summary>
@@ -516,7 +516,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_Anicom()
         {
-            return ag.ё.bbff();
+            return ClinicSettings.ё.bbff();
         }
 
         /// <summary>
@@ -526,7 +526,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_Anicom()
         {
-            return ag.ё.bbfg();
+            return ClinicSettings.ё.bbfg();
         }
 
         /// <summary>
@@ -536,7 +536,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_Anicom()
         {
-            return ag.ё.bbfh();
+            return ClinicSettings.ё.bbfh();
         }
 
         /// <summary>
@@ -576,7 +576,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_Anicom()
         {
-            return ag.ё.bbfi();
+            return ClinicSettings.ё.bbfi();
         }
 
         /// <summary>
@@ -586,7 +586,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_Anicom()
         {
-            return ag.ё.bbfj();
+            return ClinicSettings.ё.bbfj();
         }
 
         /// <summary>
@@ -596,7 +596,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_IPet()
         {
-            return ag.ё.bbfk();
+            return ClinicSettings.ё.bbfk();
         }
 
         /// <summary>
@@ -606,7 +606,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_IPet()
         {
-            return ag.ё.bbfl();
+            return ClinicSettings.ё.bbfl();
         }
 
         /// <summary>
@@ -616,7 +616,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_IPet()
         {
-            return ag.ё.bbfm();
+            return ClinicSettings.ё.bbfm();
         }
 
         /// <summary>
@@ -626,7 +626,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_IPet()
         {
-            return ag.ё.bbfn();
+            return ClinicSettings.ё.bbfn();
         }
 
         /// <summary>
@@ -636,7 +636,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_IPet()
         {
-            return ag.ё.bbfo();
+            return ClinicSettings.ё.bbfo();
         }
 
         /// <summary>
@@ -646,7 +646,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_PF()
         {
-            return ag.ё.bbfp();
+            return ClinicSettings.ё.bbfp();
         }
 
         /// <summary>
@@ -656,7 +656,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_PF()
         {
-            return ag.ё.bbfq();
+            return ClinicSettings.ё.bbfq();
         }
 
         /// <summary>
@@ -666,7 +666,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_PF()
         {
-            return ag.ё.bbfr();
+            return ClinicSettings.ё.bbfr();
         }
 
         /// <summary>
@@ -704,7 +704,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_PF()
         {
-            return ag.ё.bbfs();
+            return ClinicSettings.ё.bbfs();
         }
 
         /// <summary>
@@ -714,7 +714,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_PF()
         {
-            return ag.ё.bbft();
+            return ClinicSettings.ё.bbft();
         }
 
         /// <summary>
@@ -727,7 +727,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetInsPaymentMaxByDay(string plan_code, int outpatient_count, int inpatient_count, int op_count)
         {
-            return ag.ё.υ(plan_code, outpatient_count, inpatient_count, op_count);
+            return ClinicSettings.ё.υ(plan_code, outpatient_count, inpatient_count, op_count);
         }
 
         /// <summary>
@@ -737,7 +737,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsOnlineClameUrlPre(ac.InsuranceType ins_type)
         {
-            return ag.ё.bbhl(ins_type);
+            return ClinicSettings.ё.bbhl(ins_type);
         }
 
         /// <summary>
@@ -748,7 +748,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsIdFromPlanCode(string plan_code)
         {
-            return ag.ё.bbhj(plan_code);
+            return ClinicSettings.ё.bbhj(plan_code);
         }
 
         /// <summary>
@@ -759,7 +759,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsRyokinNoFromPlanCode(string plan_code)
         {
-            return ag.ё.bbhk(plan_code);
+            return ClinicSettings.ё.bbhk(plan_code);
         }
 
         /// <summary>
@@ -905,7 +905,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetMoviePath()
         {
-            return ag.ё.bbfu();
+            return ClinicSettings.ё.bbfu();
         }
 
         /// <summary>
@@ -915,7 +915,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadNdFromDB()
         {
-            ag.ё.bbfv();
+            ClinicSettings.ё.bbfv();
         }
 
         /// <summary>
@@ -1245,7 +1245,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadReserveLabel()
         {
-            ag.ё.bbfw();
+            ClinicSettings.ё.bbfw();
         }
 
         /// <summary>
@@ -1255,7 +1255,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetRsvLblDataTable()
         {
-            return ag.ё.bbfx();
+            return ClinicSettings.ё.bbfx();
         }
 
         /// <summary>
@@ -1266,7 +1266,7 @@ namespace w
         /// <remarks></remarks>
         public static Color GetLabelColor(int id)
         {
-            return ag.ё.υ(id);
+            return ClinicSettings.ё.υ(id);
         }
 
         /// <summary>
@@ -1369,7 +1369,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadSysCoordSetting()
         {
-            ag.ё.bbfy();
+            ClinicSettings.ё.bbfy();
         }
 
         /// <summary>
@@ -1379,7 +1379,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseFcr()
         {
-            return ag.ё.bbfz();
+            return ClinicSettings.ё.bbfz();
         }
 
         /// <summary>
@@ -1389,7 +1389,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetFcrOutput()
         {
-            return ag.ё.bbga();
+            return ClinicSettings.ё.bbga();
         }
 
         /// <summary>
@@ -1399,7 +1399,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetFcrOutputPath()
         {
-            return ag.ё.bbgb();
+            return ClinicSettings.ё.bbgb();
         }
 
         /// <summary>
@@ -1409,7 +1409,7 @@ namespace w
         /// <remarks></remarks>
         public static int _GetFcrEKarteOutput()
         {
-            return ag.ё.bbgc();
+            return ClinicSettings.ё.bbgc();
         }
 
         /// <summary>
@@ -1419,7 +1419,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetFcrEKarteOutputPath()
         {
-            return ag.ё.bbgd();
+            return ClinicSettings.ё.bbgd();
         }
 
         /// <summary>
@@ -1453,7 +1453,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseRegius()
         {
-            return ag.ё.bbge();
+            return ClinicSettings.ё.bbge();
         }
 
         /// <summary>
@@ -1463,7 +1463,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetRegiusOutput()
         {
-            return ag.ё.bbgf();
+            return ClinicSettings.ё.bbgf();
         }
     }
 }

@@ -7,9 +7,9 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    internal static partial class ag
+    internal static partial class ClinicSettings
     {
-        // ag.ё: the bodies behind ag's members (ClinicSettings.cs and ag.cs call them). Tables are
+        // ClinicSettings.ё: the bodies behind ClinicSettings' members (ClinicSettings.cs and ClinicSettings.cs call them). Tables are
         // read from the master database whole (ypv() + table, as LoadVeterinarys does); values
         // are read from the clinic row, the option row or the print settings by hidden column.
         internal partial class ё

@@ -14,7 +14,7 @@ namespace w
     /// <summary>
     /// SQL Server Utility Functions
     /// </summary>
-    partial class ag
+    partial class ClinicSettings
     {
         #region "Network Adapter Physical Address"
         internal static bool CheckServerNetwork()
