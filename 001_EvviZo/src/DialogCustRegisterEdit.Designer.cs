@@ -2605,7 +2605,7 @@ namespace EvviZo
 
         private void c_NumberofLetterVisitCount()
         {
-            DataTable table = global::a.ab.Forms.MDIParentStart.rjw.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
+            DataTable table = global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
             DataRow row = table.Rows[this.registered_address_index];
             int count = Conversions.ToInteger(row[(string) global::g.kk.azjg()]);
             count = checked(count + 1);
@@ -3284,13 +3284,13 @@ namespace EvviZo
                     command.CommandText = global::w.EtcFunction.xhe(command, cust_number, custArg1, custArg2, custArg3);
                     command.CommandText = command.CommandText + (string) global::g.kk.yyi();
                     this.ObjFormState.w = Conversions.ToInteger(command.ExecuteScalar());
-                    textArray1 = new string[] { (string) global::g.kk.yyj(), global::w.ac.TBL_CUSTDATA, (string) global::g.kk.azgl(), EscapeSql(global::a.ab.Forms.MDIParentStart.m_pc_nickname), (string) global::g.kk.azgm(), now, (string) global::g.kk.alby(), Conversions.ToString(this.ObjFormState.w), (string) global::g.kk.yqa() };
+                    textArray1 = new string[] { (string) global::g.kk.yyj(), global::w.ac.TBL_CUSTDATA, (string) global::g.kk.azgl(), EscapeSql(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname), (string) global::g.kk.azgm(), now, (string) global::g.kk.alby(), Conversions.ToString(this.ObjFormState.w), (string) global::g.kk.yqa() };
                     command.CommandText = string.Concat(textArray1);
                     command.ExecuteNonQuery();
                     command.CommandText = global::w.EtcFunction.a(command, this.ObjFormState.w, petNumber, petArg1, petArg2);
                     command.CommandText = command.CommandText + (string) global::g.kk.yyi();
                     int petId = Conversions.ToInteger(command.ExecuteScalar());
-                    textArray1 = new string[] { (string) global::g.kk.yyj(), global::w.ac.TBL_PETDATA, (string) global::g.kk.azgn(), EscapeSql(global::a.ab.Forms.MDIParentStart.m_pc_nickname), (string) global::g.kk.azgm(), now, (string) global::g.kk.abgs(), Conversions.ToString(petId), (string) global::g.kk.yqa() };
+                    textArray1 = new string[] { (string) global::g.kk.yyj(), global::w.ac.TBL_PETDATA, (string) global::g.kk.azgn(), EscapeSql(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname), (string) global::g.kk.azgm(), now, (string) global::g.kk.abgs(), Conversions.ToString(petId), (string) global::g.kk.yqa() };
                     command.CommandText = string.Concat(textArray1);
                     command.ExecuteNonQuery();
                     command.Transaction.Commit();

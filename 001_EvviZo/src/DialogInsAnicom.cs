@@ -2159,7 +2159,7 @@ namespace EvviZo
 		/// </summary>
 		private void send_to_account()
 		{
-			global::a.ab.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(spec_ins);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(spec_ins);
 		}
 		/// <summary>
 		/// Returns -1 if the date is before date_from, 1 if it is after date_to, and 0 if it is

@@ -958,7 +958,7 @@ namespace EvviZo
         }
         private void insert_specins()
         {
-            global::a.ab.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(this.dsspecins);
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(this.dsspecins);
         }
         private void tbx_op_date_TextChanged(System.Object eventSender, EventArgs eventArgs)
         {

@@ -449,7 +449,7 @@ namespace EvviZo
 		/// </summary>
 		private void PrintByKarte()
 		{
-			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
+			FormConsultHistory karte = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory;
 			if (!m_isBloodList && m_printMode == PrintMode.One)
 			{
 				karte.a(this);

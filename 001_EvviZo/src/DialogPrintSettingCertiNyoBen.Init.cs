@@ -306,7 +306,7 @@ namespace EvviZo
 			flagTesuPrint = true;
 			FindCombinedExam();
 			SavePrintSetting(print_setting_key);
-			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
+			FormConsultHistory karte = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory;
 			if (rbtn_combine.Checked)
 			{
 				karte.nak(this);
@@ -463,7 +463,7 @@ namespace EvviZo
 			Cursor = Cursors.WaitCursor;
 			m_dotCount = 0;
 			Timer1.Start();
-			FormConsultHistory karte = global::a.ab.Forms.MDIParentStart.childFormConsultHistory;
+			FormConsultHistory karte = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory;
 			C1Report report;
 			if (rbtn_combine.Checked)
 			{

@@ -85,7 +85,7 @@ namespace EvviZo {
             // ended, so printing happens with the owner in front.
             Visible = false;
             Owner.Activate();
-            global::a.ab.Forms.MDIParentStart.childFormDM.DialogPrintSettingDm_End(this);
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormDM.DialogPrintSettingDm_End(this);
             Cursor = Cursors.Default;
             // The owner is activated again after the handler runs, so focus returns to it once the
             // dialog closes.

@@ -57,7 +57,7 @@ namespace EvviZo
 		{
 			// Shown modally over the main MDI form; the selection is read only after the dialog
 			// closes.
-			this.ShowDialog((System.Windows.Forms.IWin32Window)global::a.ab.Forms.MDIParentStart);
+			this.ShowDialog((System.Windows.Forms.IWin32Window)global::EvviZo.My.MyProject.Forms.MDIParentStart);
 			return this.select_btn;
 		}
 		private void btn_visit_Click(object sender, System.EventArgs e)

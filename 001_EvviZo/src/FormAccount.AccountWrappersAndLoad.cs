@@ -1224,7 +1224,7 @@ namespace EvviZo
             kup = false;
             // The mode is switched before FormHiding is raised, so handlers see the home mode
             // already set.
-            global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
             RaiseFormHiding(sender, e);
         }
 
@@ -1247,7 +1247,7 @@ namespace EvviZo
 
             // This step runs only after the check above has passed, or when kum is not 1.
             global::w.EtcFunction.h();
-            global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
             RaiseFormHiding(sender, e);
         }
 

@@ -235,7 +235,7 @@ namespace EvviZo
 				}
 				// When neither the spec query nor any earlier row has the current pet, and no spec
 				// is selected (-1), a first sheet is made for it. That sheet also becomes kuf.
-				if (!list.Contains(kue.w) & global::a.ab.Forms.MDIParentStart.spec_id_selected == -1)
+				if (!list.Contains(kue.w) & global::EvviZo.My.MyProject.Forms.MDIParentStart.spec_id_selected == -1)
 				{
 					FormAccount.AccountDataSet item2 = default(FormAccount.AccountDataSet);
 					string text3 = kue.aao;

@@ -25,14 +25,14 @@ namespace EvviZo
 				{
 					con.Open();
 					SqlCommand com = con.CreateCommand();
-					com.CommandText = ks.ypv() + ac.TBL_SPEC_LOCK + ks.arvr() + (global::a.ab.Forms.MDIParentStart.m_mac_or_ip_addr ?? "").Replace("'", "''") + ks.arvs() + Conversions.ToString(specNumber) + ks.yqa();
+					com.CommandText = ks.ypv() + ac.TBL_SPEC_LOCK + ks.arvr() + (global::EvviZo.My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr ?? "").Replace("'", "''") + ks.arvs() + Conversions.ToString(specNumber) + ks.yqa();
 					DataTable tbl = new DataTable();
 					tbl.Load(com.ExecuteReader());
 					message = Conversions.ToString(tbl.Rows[0][(string)ks.yxr()]);
 					//?????????
 				}
 				DialogSpecLock f = new DialogSpecLock(message);
-				f.ShowDialog(global::a.ab.Forms.MDIParentStart);
+				f.ShowDialog(global::EvviZo.My.MyProject.Forms.MDIParentStart);
 				//?????????
 				if ((f.itw))
 				{

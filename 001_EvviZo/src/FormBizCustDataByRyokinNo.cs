@@ -50,7 +50,7 @@ namespace EvviZo
             global::w.EtcFunction.h();
             // The mode is switched to sales before FormHiding is raised, so listeners already see
             // the sales mode.
-            global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
 
             //本フォームを隠す
             RaiseFormHiding(sender, e);

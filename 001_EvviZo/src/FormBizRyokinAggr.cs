@@ -963,7 +963,7 @@ namespace EvviZo
         {
             // The parent's mode is set to the sales mode before the shared back handler runs, so
             // whatever that handler does next sees the new mode.
-            global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
             // GetObjectValue is applied to sender in the Visual Basic manner so that a boxed value
             // type would be passed as a copy; for a control sender it makes no difference.
             __btn_back_Click(RuntimeHelpers.GetObjectValue(sender), e);

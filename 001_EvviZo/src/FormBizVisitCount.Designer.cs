@@ -628,7 +628,7 @@ namespace EvviZo
         private void 新規登録ボタンToolStripMenuItem_Click(object sender, EventArgs e)
         {
             TSD_COMMON_FUNCTION.slback();
-            global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
             raiseFormHidingEvent(sender, e);
             dummy_button();
         }

@@ -48,7 +48,7 @@ namespace EvviZo
 		private string GetAgeText()
 		{
 			string t = "";
-			string dateText = global::a.ab.Forms.MDIParentStart.childFormConsultHistory.mta.F;
+			string dateText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta.F;
 			if (Operators.CompareString(dateText, "", false) != 0) {
 				string[] parts = dateText.Split('/');
 				switch (parts.Length) {

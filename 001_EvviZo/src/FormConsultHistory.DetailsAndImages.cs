@@ -655,7 +655,7 @@ namespace EvviZo
                 {
                     // An id of -1 means a new entry; the next id is taken from the open history
                     // form.
-                    val1 = global::a.ab.Forms.MDIParentStart.childFormConsultHistory.a(mta.w, val2);
+                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.a(mta.w, val2);
                 }
 
                 // 同じ来院の場合を想定して既存があるか確認する

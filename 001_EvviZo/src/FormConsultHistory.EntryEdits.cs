@@ -304,7 +304,7 @@ namespace EvviZo
 			}
 			finally
 			{
-				global::a.ab.Forms.MDIParentStart.BringToFront();
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
 			}
 		}
 
@@ -355,7 +355,7 @@ namespace EvviZo
 			}
 			finally
 			{
-				global::a.ab.Forms.MDIParentStart.BringToFront();
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
 			}
 		}
 
@@ -390,7 +390,7 @@ namespace EvviZo
 			}
 			finally
 			{
-				global::a.ab.Forms.MDIParentStart.BringToFront();
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
 			}
 		}
 
@@ -441,7 +441,7 @@ namespace EvviZo
 			}
 			finally
 			{
-				global::a.ab.Forms.MDIParentStart.BringToFront();
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
 			}
 		}
 
@@ -477,7 +477,7 @@ namespace EvviZo
 			}
 			finally
 			{
-				global::a.ab.Forms.MDIParentStart.BringToFront();
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
 			}
 		}
 
@@ -526,7 +526,7 @@ namespace EvviZo
 			}
 			finally
 			{
-				global::a.ab.Forms.MDIParentStart.BringToFront();
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
 			}
 		}
 

@@ -139,7 +139,7 @@ namespace EvviZo
 			// Back to the customer screen, which both openers of the karte (reception, customer
 			// screen) set to the karte's customer.
 			global::w.EtcFunction.BeforeModeChange();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			zR(sender, e);
 		}
 

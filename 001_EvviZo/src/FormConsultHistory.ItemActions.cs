@@ -478,7 +478,7 @@ namespace EvviZo
                             }
                         }
 
-                        global::w.EtcFunction.ShowNotice(global::g.kk.anoy(), global::a.ab.Forms.MDIParentStart);
+                        global::w.EtcFunction.ShowNotice(global::g.kk.anoy(), global::EvviZo.My.MyProject.Forms.MDIParentStart);
 
                         // データ取得
                         F(mta.w, Conversions.ToString(dr[global::g.kk.ahbi()]));

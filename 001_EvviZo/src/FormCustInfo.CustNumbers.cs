@@ -159,7 +159,7 @@ namespace EvviZo
                         {
                             if (File.Exists(imagePath))
                             {
-                                global::a.ab.Computer.FileSystem.DeleteFile(imagePath, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException);
+                                global::EvviZo.My.MyProject.Computer.FileSystem.DeleteFile(imagePath, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException);
                             }
                         }
                         catch (Exception ex)
@@ -173,7 +173,7 @@ namespace EvviZo
                 {
                     try
                     {
-                        global::a.ab.Computer.FileSystem.DeleteFile(imageFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException);
+                        global::EvviZo.My.MyProject.Computer.FileSystem.DeleteFile(imageFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException);
                     }
                     catch (Exception ex)
                     {

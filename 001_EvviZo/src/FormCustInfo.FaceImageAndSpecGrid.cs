@@ -205,7 +205,7 @@ namespace EvviZo
 		{
 			this.wxz();
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -213,7 +213,7 @@ namespace EvviZo
 		{
 			this.wxz();
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -221,7 +221,7 @@ namespace EvviZo
 		{
 			this.wxz();
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 

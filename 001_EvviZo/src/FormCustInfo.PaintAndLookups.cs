@@ -337,8 +337,8 @@ namespace EvviZo
                         Cursor = Cursors.WaitCursor;
                         string s = Application.StartupPath + g.kk.alqz();
 
-                        int posX = global::a.ab.Forms.MDIParentStart.Right;
-                        int posY = global::a.ab.Forms.MDIParentStart.Top;
+                        int posX = global::EvviZo.My.MyProject.Forms.MDIParentStart.Right;
+                        int posY = global::EvviZo.My.MyProject.Forms.MDIParentStart.Top;
 
                         const int width = 200;
 
@@ -346,7 +346,7 @@ namespace EvviZo
 
                         //check that size does not exceed the display width
                         if (posX + width > scr.Bounds.Right)
-                            posX = global::a.ab.Forms.MDIParentStart.Right - width;
+                            posX = global::EvviZo.My.MyProject.Forms.MDIParentStart.Right - width;
                         else
                         {
 
@@ -420,8 +420,8 @@ namespace EvviZo
                 string s = Application.StartupPath + g.kk.alqz();
 
 
-                int posX = global::a.ab.Forms.MDIParentStart.Right;
-                int posY = global::a.ab.Forms.MDIParentStart.Top;
+                int posX = global::EvviZo.My.MyProject.Forms.MDIParentStart.Right;
+                int posY = global::EvviZo.My.MyProject.Forms.MDIParentStart.Top;
 
                 const int width = 220;
 
@@ -429,7 +429,7 @@ namespace EvviZo
 
                 //check that size does not exceed the display width
                 if (posX + width > scr.Bounds.Right)
-                    posX = global::a.ab.Forms.MDIParentStart.Right - width;
+                    posX = global::EvviZo.My.MyProject.Forms.MDIParentStart.Right - width;
                 else
                 {
 

@@ -456,7 +456,7 @@ namespace EvviZo
                         // 立ち上がりエラーが起きるので、メニューも含めて全て閉じる
                         wwu();
                         wwv();
-                        global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+                        global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
                         zR(this, null); // ＨＯＭＥボタンを押したつもり
 
                         return;
@@ -469,7 +469,7 @@ namespace EvviZo
 
                     // 通知バーを更新できるように外部保持
                     SetPetsDetail(recent_w);
-                    global::a.ab.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+                    global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
 
                 }
                 // 移動または分割

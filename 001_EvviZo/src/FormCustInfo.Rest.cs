@@ -2049,17 +2049,17 @@ namespace EvviZo
 			string karteNo = m_karte_no_selected;
 			if (string.IsNullOrEmpty(karteNo))
 			{
-				karteNo = global::a.ab.Forms.MDIParentStart.m_karte_no;
+				karteNo = global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no;
 			}
 			m_karte_no_selected = "";
 			if (!string.IsNullOrEmpty(karteNo))
 			{
 				wQ(karteNo);
 			}
-			else if (!string.IsNullOrEmpty(global::a.ab.Forms.MDIParentStart.m_cust_no_selected))
+			else if (!string.IsNullOrEmpty(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected))
 			{
-				SetCustDetail(global::a.ab.Forms.MDIParentStart.m_cust_no_selected);
-				SetPetsDetail(global::a.ab.Forms.MDIParentStart.m_cust_no_selected);
+				SetCustDetail(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected);
+				SetPetsDetail(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected);
 			}
 		}
 
@@ -2099,7 +2099,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			global::a.ab.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
 			CustomerNoLabel.Text = nqt.mf;
 			CustNameLabel.Text = FitTextToLabel(nqt.x + "　" + nqt.mh, CustNameLabel);
 			CustNameKanaLabel.Text = nqt.g + " " + nqt.c;
@@ -2298,7 +2298,7 @@ namespace EvviZo
 				return;
 			}
 			HideForm();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 			zR(this, EventArgs.Empty);
 		}
 
@@ -2400,7 +2400,7 @@ namespace EvviZo
 			{
 				wwu();
 				wwv();
-				global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 				zR(this, null);
 				return;
 			}
@@ -2426,7 +2426,7 @@ namespace EvviZo
 			{
 				SetCustDetail(newCustNo);
 				SetPetsDetail(newCustNo);
-				global::a.ab.Forms.MDIParentStart.m_cust_no_selected = newCustNo;
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = newCustNo;
 			}
 		}
 
@@ -2530,9 +2530,9 @@ namespace EvviZo
 		// カルテを開く
 		private void tF(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.m_karte_no = nqu.aao;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
 			global::w.EtcFunction.xht(nqu.aao);
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			zR(sender, e);
 		}
 
@@ -2960,15 +2960,15 @@ namespace EvviZo
 		// 予約・入院・ポイント・支払方法・明細書の再印刷・明細のコピー
 		private void ReserveRegisterButton_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.m_karte_no = nqu.aao;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
 			nuc(sender, e);
 		}
 
 		// 入院・ホテル: the pet's stay is registered on the reception screen, which then shows it.
 		private void HospButton_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.m_karte_no = nqu.aao;
-			if (global::a.ab.Forms.MDIParentStart.childFormReceptionEpark.AddHospHotel(nqu.PetId))
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
+			if (global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormReceptionEpark.AddHospHotel(nqu.PetId))
 			{
 				nub(sender, e);
 			}

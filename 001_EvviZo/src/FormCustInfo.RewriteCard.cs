@@ -407,8 +407,8 @@ namespace EvviZo
                     if (fields.Length == 5)
                     {
                         string cardValue = fields[4];
-                        global::a.ab.Forms.MDIParentStart.wl(cardValue);
-                        global::a.ab.Forms.MDIParentStart.childFormCustInfo.wQ(cardValue);
+                        global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(cardValue);
+                        global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(cardValue);
                     }
                 }
                 catch (System.Exception ex)

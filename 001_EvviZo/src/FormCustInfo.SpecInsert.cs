@@ -100,11 +100,11 @@ namespace EvviZo
                     foreach (DataRow row in customerTable.Rows)
                     {
                         int custNo = Conversions.ToInteger(row[(string)global::g.kk.yhl()]);
-                        command.CommandText = (string)global::g.kk.yxz() + global::w.ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(custNo) + (string)global::g.kk.abod() + global::a.ab.Forms.MDIParentStart.m_mac_or_ip_addr + (string)global::g.kk.aapp();
+                        command.CommandText = (string)global::g.kk.yxz() + global::w.ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(custNo) + (string)global::g.kk.abod() + global::EvviZo.My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr + (string)global::g.kk.aapp();
                         if ((Conversions.ToInteger(command.ExecuteScalar()) > 0))
                         {
                             locked = true;
-                            command.CommandText = (string)global::g.kk.aboc() + global::w.ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(custNo) + (string)global::g.kk.abod() + global::a.ab.Forms.MDIParentStart.m_mac_or_ip_addr + (string)global::g.kk.aapp();
+                            command.CommandText = (string)global::g.kk.aboc() + global::w.ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(custNo) + (string)global::g.kk.abod() + global::EvviZo.My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr + (string)global::g.kk.aapp();
                             object value = RuntimeHelpers.GetObjectValue(command.ExecuteScalar());
                             lockUser = ((!Information.IsDBNull(RuntimeHelpers.GetObjectValue(value))) ? Conversions.ToString(value) : "");
                             break;

@@ -34,7 +34,7 @@ namespace EvviZo
 
 		private void btn_home_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			FormHidingEvent?.Invoke(sender, e);
 		}
 

@@ -27,7 +27,7 @@ namespace EvviZo
         {
             Cursor = System.Windows.Forms.Cursors.WaitCursor;
             xK();
-            global::a.ab.Forms.MDIParentStart.childFormInsRezept.ShowPrintForm();
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormInsRezept.ShowPrintForm();
             Close();
         }
 

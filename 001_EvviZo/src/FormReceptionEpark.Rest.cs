@@ -412,9 +412,9 @@ namespace EvviZo
 		// The visitor's spec on the account screen.
 		private void OpenAccount(int visitor_id)
 		{
-			global::a.ab.Forms.MDIParentStart.visitor_id_selected = visitor_id;
-			global::a.ab.Forms.MDIParentStart.spec_id_selected = GetSpecId(visitor_id);
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.visitor_id_selected = visitor_id;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.spec_id_selected = GetSpecId(visitor_id);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
 			FormHidingEventRaise(this, null);
 		}
 
@@ -438,10 +438,10 @@ namespace EvviZo
 					ShowMedicalRecordFromHosp(hosp_id);
 					break;
 				case DialogHospActionButton.SelectAction.Account:
-					global::a.ab.Forms.MDIParentStart.visitor_id_selected = -1;
-					global::a.ab.Forms.MDIParentStart.spec_id_selected = -1;
-					global::a.ab.Forms.MDIParentStart.m_karte_no = karte_no;
-					global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
+					global::EvviZo.My.MyProject.Forms.MDIParentStart.visitor_id_selected = -1;
+					global::EvviZo.My.MyProject.Forms.MDIParentStart.spec_id_selected = -1;
+					global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = karte_no;
+					global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
 					FormHidingEventRaise(this, null);
 					break;
 				case DialogHospActionButton.SelectAction.Visit:

@@ -104,7 +104,7 @@ namespace EvviZo
 		private void btn_home_Click(object sender, System.EventArgs e)
 		{
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -112,7 +112,7 @@ namespace EvviZo
 		private void btn_search_lefttab_Click(object sender, System.EventArgs e)
 		{
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -120,7 +120,7 @@ namespace EvviZo
 		private void btn_custinfo_lefttab_Click(object sender, System.EventArgs e)
 		{
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -128,7 +128,7 @@ namespace EvviZo
 		private void btn_reserve_lefttab_Click(object sender, System.EventArgs e)
 		{
 			global::w.EtcFunction.h();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -568,10 +568,10 @@ namespace EvviZo
 			if (underExam) {
 				ChangeVisitorStatusById(visitor_id, VisitorStatus.UnderExam);
 			}
-			global::a.ab.Forms.MDIParentStart.wl(karte_no);
-			global::a.ab.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(karte_no);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
 			global::w.EtcFunction.xht(karte_no);
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			FormHidingEventRaise(this, null);
 		}
 

@@ -230,14 +230,14 @@ namespace EvviZo
 		private void LefttabArea_Custinfo_Click(object sender, EventArgs e)
 		{
 			global::w.EtcFunction.BeforeModeChange();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
 		private void ButtonBack_Click(object sender, EventArgs e)
 		{
 			global::w.EtcFunction.BeforeModeChange();
-			global::a.ab.Forms.MDIParentStart.mode = global::a.ab.Forms.MDIParentStart.mode_prev;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = global::EvviZo.My.MyProject.Forms.MDIParentStart.mode_prev;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 

@@ -642,7 +642,7 @@ namespace EvviZo
 
 		private void ButtonReturn_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -701,9 +701,9 @@ namespace EvviZo
 			}
 			// Both the MDI parent and the customer-info child get the number before the mode
 			// switch. ReturnToMain then opens the record for that pet.
-			global::a.ab.Forms.MDIParentStart.m_karte_no = strReserveId;
-			global::a.ab.Forms.MDIParentStart.childFormCustInfo.m_karte_no_selected = strReserveId;
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = strReserveId;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.m_karte_no_selected = strReserveId;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -1649,14 +1649,14 @@ namespace EvviZo
 		private void LefttabArea_simple_Click(object sender, EventArgs e)
 		{
 			global::w.EtcFunction.BeforeModeChange();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
 		private void LefttabArea_Reception_Click(object sender, EventArgs e)
 		{
 			global::w.EtcFunction.BeforeModeChange();
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			ReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 

@@ -77,13 +77,13 @@ namespace EvviZo
 
 		private void btn_back_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			msubReturnToMain(sender, e);
 		}
 
 		private void btn_ltab_account_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
 			msubReturnToMain(sender, e);
 		}
 

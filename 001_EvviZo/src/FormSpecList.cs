@@ -486,7 +486,7 @@ namespace EvviZo
 
 		private void btn_home_Click(object sender, EventArgs e)
 		{
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			msubReturnToMain(RuntimeHelpers.GetObjectValue(sender), e);
 		}
 
@@ -824,26 +824,26 @@ namespace EvviZo
 			string text2 = text;
 			// visitor_id_selected is cleared to -1 so that the account screen is driven by
 			// spec_id_selected alone.
-			global::a.ab.Forms.MDIParentStart.visitor_id_selected = -1;
-			global::a.ab.Forms.MDIParentStart.spec_id_selected = A_0;
-			if (Operators.CompareString(text2, "", false) == 0 && global::a.ab.Forms.MDIParentStart.MustBeChangedToVersionChoice != null)
-				text2 = global::a.ab.Forms.MDIParentStart.MustBeChangedToVersionChoice.VersionName;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.visitor_id_selected = -1;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.spec_id_selected = A_0;
+			if (Operators.CompareString(text2, "", false) == 0 && global::EvviZo.My.MyProject.Forms.MDIParentStart.MustBeChangedToVersionChoice != null)
+				text2 = global::EvviZo.My.MyProject.Forms.MDIParentStart.MustBeChangedToVersionChoice.VersionName;
 			// For the two Ahd[1907]/[1908] values, only Change_On_SelectChanged is set. Any other
 			// value also reconfigures visit days, customer info and web visibility before
 			// switching screens.
 			if (Operators.CompareString(text2, (string)ModCommon.Ahd[1907], false) == 0 || Operators.CompareString(text2, (string)ModCommon.Ahd[1908], false) == 0)
 			{
-				global::a.ab.Forms.MDIParentStart.childFormAccount.Change_On_SelectChanged = true;
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.Change_On_SelectChanged = true;
 			}
 			else
 			{
-				global::a.ab.Forms.MDIParentStart.childFormAccount.Change_On_SelectChanged = false;
-				global::a.ab.Forms.MDIParentStart.SetVisitDays(text2);
-				global::a.ab.Forms.MDIParentStart.childFormCustInfo.ApplySpec(text2);
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.Change_On_SelectChanged = false;
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.SetVisitDays(text2);
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.ApplySpec(text2);
 				Common.ControlAccountVisibleOfVersionWeb(text2);
-				global::a.ab.Forms.MDIParentStart.is_change_dispspec = true;
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.is_change_dispspec = true;
 			}
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_ACCOUNT;
 			msubReturnToMain(this, null);
 		}
 
@@ -854,8 +854,8 @@ namespace EvviZo
 			// There is no -1 check here, unlike ShowAccount. The row index from FindRow is used
 			// directly to read the key.
 			string text = Conversions.ToString(A_1[row, (string)ModCommon.Ahd[2585]]);
-			global::a.ab.Forms.MDIParentStart.m_karte_no = text;
-			global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = text;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 			msubReturnToMain(this, null);
 		}
 

@@ -342,7 +342,7 @@ namespace EvviZo
 			if (result == DialogPck7Closing.Result.MoveSpecList)
 			{
 				global::w.EtcFunction.h();
-				global::a.ab.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
+				global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
 				HideForm(sender, e);
 				return;
 			}

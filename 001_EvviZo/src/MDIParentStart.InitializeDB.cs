@@ -597,7 +597,7 @@ namespace EvviZo
                         // The old subkey is deleted only after every value has been written. If
                         // deletion fails, the exception is swallowed below, and the copied values
                         // remain.
-                        global::a.ab.Computer.Registry.CurrentUser.DeleteSubKey((string)global::g.kk.acfk());
+                        global::EvviZo.My.MyProject.Computer.Registry.CurrentUser.DeleteSubKey((string)global::g.kk.acfk());
                     }
                 }
             }

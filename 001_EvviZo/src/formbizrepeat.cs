@@ -80,7 +80,7 @@ namespace EvviZo
             {
                 // Back button only reactivates the existing sales child form; this form stays
                 // open.
-                global::a.ab.Forms.MDIParentStart.childFormSales.Activate();
+                global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormSales.Activate();
             }
     }
 }

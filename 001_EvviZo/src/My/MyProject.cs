@@ -218,10 +218,3 @@ namespace EvviZo.My
 	}
 }
 
-namespace a
-{
-	// The obfuscated name of EvviZo.My.MyProject: the same Forms, Computer and Application.
-	internal class ab : EvviZo.My.MyProject
-	{
-	}
-}

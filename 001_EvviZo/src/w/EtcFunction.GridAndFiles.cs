@@ -251,7 +251,7 @@ namespace w
 				string text = "";
 				// The version comes from the assembly that holds the MDI start form, not from the
 				// calling assembly.
-				Version version = global::a.ab.Forms.MDIParentStart.GetType().Assembly.GetName().Version;
+				Version version = global::EvviZo.My.MyProject.Forms.MDIParentStart.GetType().Assembly.GetName().Version;
 				// The third value is Revision, not Build.
 				text = string.Format((string)kk.abkq(), version.Major, version.Minor, version.Revision);
 				string result = text;

@@ -1439,7 +1439,7 @@ namespace w
                 frm_notice.Show();
 
                 // The main MDI parent gets focus back after the notice screen opens.
-                global::a.ab.Forms.MDIParentStart.Activate();
+                global::EvviZo.My.MyProject.Forms.MDIParentStart.Activate();
             }
         }
     }

@@ -157,7 +157,7 @@ namespace w
                                 string destFileName = text7 + Path.GetFileName(text9);
                                 // The final true overwrites a file of the same name that is
                                 // already in the archive.
-                                global::a.ab.Computer.FileSystem.MoveFile(text9, destFileName, true);
+                                global::EvviZo.My.MyProject.Computer.FileSystem.MoveFile(text9, destFileName, true);
                             }
                         }
                         catch (Exception ex3)
@@ -516,7 +516,7 @@ namespace w
         {
             try
             {
-                string pc_nickname = global::a.ab.Forms.MDIParentStart.m_pc_nickname;
+                string pc_nickname = global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname;
                 DateTime now = DateAndTime.Now;
                 // The time is stored as text with hundredths of a second, for example "2000-01-02
                 // 03:04:05.06".

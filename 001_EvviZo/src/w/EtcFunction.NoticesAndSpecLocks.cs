@@ -230,11 +230,11 @@ namespace w
                     {
                         string @str = Conversions.ToString(dt.Rows[0][(string)global::g.kk.yxr()]);
                         var f2 = new EvviZo.DialogSpecLock(@str);
-                        f2.ShowDialog(global::a.ab.Forms.MDIParentStart);
+                        f2.ShowDialog(global::EvviZo.My.MyProject.Forms.MDIParentStart);
                         if (f2.itw)
                         {
                             EtcFunction.a(id);
-                            ShowNotice((string)global::g.kk.abok(), global::a.ab.Forms.MDIParentStart);
+                            ShowNotice((string)global::g.kk.abok(), global::EvviZo.My.MyProject.Forms.MDIParentStart);
                         }
                     }
                 }
@@ -254,7 +254,7 @@ namespace w
                             // Deletes only the lock on this id held by this machine's address.
                             // Errors are swallowed so closing a screen never fails on lock
                             // cleanup.
-                            sqlCommand.CommandText = (string)global::g.kk.yyl() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abny() + global::a.ab.Forms.MDIParentStart.m_mac_or_ip_addr?.Replace("'", "''") + (string)global::g.kk.aapp();
+                            sqlCommand.CommandText = (string)global::g.kk.yyl() + ac.TBL_SPEC_LOCK + (string)global::g.kk.yxq() + Conversions.ToString(id) + (string)global::g.kk.abny() + global::EvviZo.My.MyProject.Forms.MDIParentStart.m_mac_or_ip_addr?.Replace("'", "''") + (string)global::g.kk.aapp();
                             sqlCommand.ExecuteNonQuery();
                         }
                         catch (Exception ex)

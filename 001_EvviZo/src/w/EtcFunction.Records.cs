@@ -79,7 +79,7 @@ namespace w
 		// A spec can be edited here when no other PC holds its lock.
 		internal static bool LockSpec(int spec_id)
 		{
-			return !ә.IsSpecLockedByOthers(spec_id, global::a.ab.Forms.MDIParentStart.m_pc_nickname);
+			return !ә.IsSpecLockedByOthers(spec_id, global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname);
 		}
 
 		// Tells who holds the lock of the spec (and lets it be released).

@@ -85,13 +85,13 @@ namespace w
 		// The karte the consult history screen opens next.
 		internal static void xht(string karte_no)
 		{
-			global::a.ab.Forms.MDIParentStart.m_karte_no = karte_no;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = karte_no;
 		}
 
 		// The customer whose pets are being read becomes the main window's selected customer.
 		internal static void xgr(string cust_no)
 		{
-			global::a.ab.Forms.MDIParentStart.m_cust_no_selected = cust_no;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = cust_no;
 		}
 
 		// The reception's names for HasVisitMemo and ShowVisitMemoList: a customer with visit

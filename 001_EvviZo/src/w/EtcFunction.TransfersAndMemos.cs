@@ -10,7 +10,7 @@ using System.Text;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using a;
+using EvviZo.My;
 using g;
 
 namespace w
@@ -551,7 +551,7 @@ namespace w
         internal static void ShowVisitMemoList(int customerId)
         {
             EvviZo.DialogVisitMemoList dialogVisitMemoList = new EvviZo.DialogVisitMemoList(customerId);
-            dialogVisitMemoList.ShowDialog(ab.Forms.MDIParentStart);
+            dialogVisitMemoList.ShowDialog(MyProject.Forms.MDIParentStart);
         }
 
         /// <summary>

@@ -373,11 +373,11 @@ namespace w
             catch (Exception ex)
             { }
 
-            global::a.ab.Forms.MDIParentStart.TopMost = true;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.TopMost = true;
             Application.DoEvents();
-            global::a.ab.Forms.MDIParentStart.TopMost = false;
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.TopMost = false;
             Application.DoEvents();
-            global::a.ab.Forms.MDIParentStart.BringToFront();
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.BringToFront();
             Application.DoEvents();
         }
 
@@ -562,7 +562,7 @@ namespace w
                 roy.StartInfo.FileName = VFDpath;
                 // Exited is raised on the main form's thread, so the handler may show message
                 // boxes and clear roy without locking.
-                roy.SynchronizingObject = global::a.ab.Forms.MDIParentStart;
+                roy.SynchronizingObject = global::EvviZo.My.MyProject.Forms.MDIParentStart;
                 roy.Exited += new System.EventHandler(VFD_COM_exited);
                 roy.EnableRaisingEvents = true;
 

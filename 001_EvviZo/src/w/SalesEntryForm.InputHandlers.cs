@@ -436,9 +436,9 @@ namespace w
                     command = connection.CreateCommand();
                     command.Transaction = connection.BeginTransaction();
                     salesRow = hvj.Tables[ac.TBL_SALES].Copy().Rows[0];
-                    command.CommandText = global::a.ab.Forms.MDIParentStart.childFormCustInfo.F(salesRow) + (string)Res.algc();
+                    command.CommandText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.F(salesRow) + (string)Res.algc();
                     recordId = Conversions.ToInteger(command.ExecuteScalar());
-                    command.CommandText = global::a.ab.Forms.MDIParentStart.childFormCustInfo.GetSalesRecordSql(recordId, hvk);
+                    command.CommandText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.GetSalesRecordSql(recordId, hvk);
                     command.ExecuteNonQuery();
                     saleTime = DateAndTime.Now;
                     saleTime = saleTime.AddMinutes(1.0);

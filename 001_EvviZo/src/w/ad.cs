@@ -1076,7 +1076,7 @@ namespace w
 
         private void update_account_form()
         {
-            global::a.ab.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(ds_ins);
+            global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.SetSpecInsurance(ds_ins);
         }
 
         /// <summary>

@@ -33,7 +33,7 @@ namespace App.Settings
     // A log line is written only inside the install week and only in customer-info mode. The start
     // time is kept in logstr and written together with the end time, so an exception in between
     // drops both.
-    if (IsLogEnabled() && global::a.ab.Forms.MDIParentStart.mode == EvviZo.MDIParentStart.MODE_CUSTINFO)
+    if (IsLogEnabled() && global::EvviZo.My.MyProject.Forms.MDIParentStart.mode == EvviZo.MDIParentStart.MODE_CUSTINFO)
     {
         logstr.Append(DateAndTime.Now.ToString((string)ResourceStrings.zzw()) + (string)ResourceStrings.zzx());
     }
@@ -94,7 +94,7 @@ namespace App.Settings
      }
     }
 
-    if (IsLogEnabled() && global::a.ab.Forms.MDIParentStart.mode == EvviZo.MDIParentStart.MODE_CUSTINFO)
+    if (IsLogEnabled() && global::EvviZo.My.MyProject.Forms.MDIParentStart.mode == EvviZo.MDIParentStart.MODE_CUSTINFO)
     {
         logstr.Append(DateAndTime.Now.ToString((string)ResourceStrings.zzw()) + (string)ResourceStrings.aaaa());
         WriteLog(logstr.ToString());
