@@ -36,7 +36,7 @@ Public Class ClassFormPositionSize
 
         ' GetValue returns the default when the value is missing and Nothing when the key does not
         ' exist. Both cases end in default_value.
-        Dim rv As Object = Registry.GetValue(ROOT_PATH & My.Resources.SeparatorFixed & frmname, itemname, default_value)
+        Dim rv As Object = Registry.GetValue(ROOT_PATH & My.Resources.SeparatorFixed & appname & My.Resources.SeparatorFixed & frmname, itemname, default_value)
 
         If rv IsNot Nothing Then
             ' A stored value that cannot convert to Integer, such as a non-numeric string, throws
