@@ -58,6 +58,7 @@ Public Class DialogDmPrtSetting
         form_print.StartPosition = FormStartPosition.CenterParent
         ' ShowDialog blocks, so this dialog closes only after the print screen does.
         form_print.ShowDialog(Me)
+        form_print.Dispose()
         '画面を閉じる
         Me.Cursor = Cursors.Default
         Me.Close()
