@@ -312,11 +312,11 @@ Partial Public Class DialogEkarteInquiryTpl
         Dim PDelRows = New List(Of Integer)
         Dim TDelRows = New List(Of Integer)
 
-        '見積区分一覧　削除対象を選定
-        SelectDeleteTargets(PDelRows, TDelRows)
-
         'データベース更新
         Try
+            '見積区分一覧　削除対象を選定
+            SelectDeleteTargets(PDelRows, TDelRows)
+
             ' Nothing is committed unless every statement succeeds. If one throws, the connection
             ' is disposed without Commit, the transaction is rolled back, and False keeps the
             ' dialog open with the edits still in memory.
