@@ -95,10 +95,10 @@ Public Class DialogEkarteMedTermAddEdit
             Case Else
                 Me.pnl_ryokin.Visible = False
                 ' The button panel is anchored to the bottom, so shrinking by the fee panel height
-                ' (160) pulls the buttons up over the hidden panel. Moving Top up by half (80)
+                ' (160) pulls the buttons up over the hidden panel. Moving Top down by half (80)
                 ' keeps the dialog centred where it was.
                 Me.Height = Me.Height - Me.pnl_ryokin.Height
-                Me.Top = Me.Top - Me.pnl_ryokin.Height \ 2
+                Me.Top = Me.Top + Me.pnl_ryokin.Height \ 2
         End Select
     End Sub
 
