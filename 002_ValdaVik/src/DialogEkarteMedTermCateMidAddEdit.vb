@@ -71,7 +71,7 @@ Public Class DialogEkarteMedTermCateMidAddEdit
         '-----------------
         '入力チェック
         '-----------------
-        If ((Me.tbx_name.Text = "")) Then
+        If ((Me.tbx_name.Text.Trim() = "")) Then
             MessageBox.Show(Resources.Res.メッセージ_中分類名入力忘れ, Resources.Res.ボタン_中分類名, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -122,6 +122,7 @@ Public Class DialogEkarteMedTermCateMidAddEdit
             Dim dr As DialogResult = dialog.ShowDialog(Me)
             ' Shows this dialog again whether the term dialog was confirmed or cancelled.
             Me.Visible = True
+            dialog.Dispose()
 
             If ((dr = DialogResult.OK)) Then
                 'データテーブルを切り替える
