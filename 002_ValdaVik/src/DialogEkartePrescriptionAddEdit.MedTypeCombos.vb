@@ -31,7 +31,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
             Dim li As Integer = 0
 
             For i As Integer = 0 To cbbx_ps_med_type.Items.Count - 1
-                If CType(cbbx_ps_med_type.Items(i), String).StartsWith(ps_med_type_number) Then
+                If cbbx_ps_med_type.GetItemText(cbbx_ps_med_type.Items(i)).StartsWith(ps_med_type_number) Then
                     li = i
                     Exit For
                 End If
