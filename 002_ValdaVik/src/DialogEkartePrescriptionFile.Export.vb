@@ -85,7 +85,7 @@ Partial Class DialogEkartePrescriptionFile
         Try
             Dim drMST_PS_Grp As DataRow
             For Each drMST_PS_Grp In dtMST_PS_Grp.Rows
-                ' Dictionary.Add throws on a duplicate key, and the empty Catch below then ends
+                ' Dictionary.Add throws on a duplicate key, and the Catch below then ends
                 ' all loading. The rest of the groups are left out, and the unit dictionary stays
                 ' empty because its loop comes after.
                 dicProcessing_Grp.Add(drMST_PS_Grp(DivGroup.СBMПoint), drMST_PS_Grp(DivGroup.spread_name))
@@ -97,6 +97,7 @@ Partial Class DialogEkartePrescriptionFile
             Next
         Catch ex As Exception
             '例外処理
+            MessageBox.Show(String.Concat(TextAttribute.edoС1Notification, ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub
@@ -123,8 +124,7 @@ Partial Class DialogEkartePrescriptionFile
 #Region "エクスポート機能"
 
     Private Sub btn_export_Click(sender As Object, e As EventArgs) Handles btn_export.Click
-        ' A cancelled save dialog or a failed export returns False. The dialog then stays open
-        ' with no notice.
+        ' A cancelled save dialog or a failed export returns False. The dialog then stays open.
         If excute_export() Then
             If err_msg <> "" Then
                 ' The message is built around err_msg and then cleared, so a later export does not
@@ -210,8 +210,8 @@ Partial Class DialogEkartePrescriptionFile
             Using mst_xls_book As New C1.C1Excel.C1XLBook()
                 ''Excel-File ファイル作成
                 CreateMasterSheetEx(mst_xls_book, dt_processing_med_type, dt_processing_grp)
-                ' Rows(0) throws when the export table is empty. The Catch then makes the export
-                ' return False, nothing is shown, and the dialog stays open.
+                ' Rows(0) throws when the export table is empty. The Catch then shows the error,
+                ' makes the export return False, and the dialog stays open.
                 CreateMasterSheet(mst_xls_book, dtMST_PS_Export.Rows(0).Item(PSmaster.Nm))
                 '保存パスに保存
                 mst_xls_book.Save(SelectedFileName)
@@ -219,10 +219,11 @@ Partial Class DialogEkartePrescriptionFile
 
 
             ' This is reached only after Save succeeds. A failed query, an empty table or a failed
-            ' save all return False without a message.
+            ' save all show a message and return False.
             ExportMethod = True
         Catch ex As Exception
             '例外処理
+            MessageBox.Show(String.Concat(TextAttribute.edoС1Notification, ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ExportMethod = False
         Finally
             ' The Finally block disposes both tables whether or not the export succeeded.
