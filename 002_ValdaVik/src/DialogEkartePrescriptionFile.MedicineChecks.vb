@@ -212,14 +212,30 @@ Partial Public Class DialogEkartePrescriptionFile
     End Function
 
     ''' <summary>
-    ''' These parameters hide the fields of the same name. A missing key stops the loop, and rows
-    ''' updated before that point stay changed.
+    ''' These parameters hide the fields of the same name. A missing key stops before any row is
+    ''' updated, and the missing code is shown.
     ''' </summary>
     Private Function CheckNewMedicine(ByVal dictToTKBN As Dictionary(Of String, String), ByVal dictToSXKBM As Dictionary(Of String, String)) As Boolean
 
         Dim bRet As Boolean = False
         Try
             Call MTMSTestStart(My.Resources.EkPrescriptionFileMedicineInfo)
+
+            For Each row As DataRow In dtPSK_MED.Rows
+                Dim YKKMCD As String = CStr(row(PharmacyMessageProperties.drugSRelDrg))
+                If Not dictToTKBN.ContainsKey(YKKMCD) Then
+                    MessageBox.Show(My.Resources.EkPrescriptionFileMedicineCode & YKKMCD, My.Resources.EkMTMSErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Return False
+                End If
+            Next
+
+            For Each row As DataRow In dtPSK_ADM.Rows
+                Dim DRGCD1 As String = CStr(row(PharmacyMessageProperties.admDrg))
+                If Not dictToSXKBM.ContainsKey(DRGCD1) Then
+                    MessageBox.Show(My.Resources.EkPrescriptionFileMedicineCode & DRGCD1, My.Resources.EkMTMSErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Return False
+                End If
+            Next
 
             For Each row As DataRow In dtPSK_MED.Rows
                 Dim YKKMCD As String = CStr(row(PharmacyMessageProperties.drugSRelDrg))
