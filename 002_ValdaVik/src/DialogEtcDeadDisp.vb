@@ -14,9 +14,9 @@ Public Class DialogEtcDeadDisp
             '死亡、紛失、譲渡事由取得
             Using dt_dl As New DataTable
                 Using da As New SqlDataAdapter(My.Resources.SqlSelectAll & DbCommon.MST_DEAD_LOST, DbCommon.ConnectionString)
-                    ' Only Rows(0) is read below. An empty table or a null value throws, the empty
-                    ' Catch swallows it, and the boxes stay blank with the handlers below never
-                    ' attached.
+                    ' Only Rows(0) is read below. An empty table or a null value throws, the
+                    ' Catch reports it and disables OK, and the boxes stay blank with the handlers
+                    ' below never attached.
                     da.Fill(dt_dl)
                 End Using
 
@@ -53,6 +53,8 @@ Public Class DialogEtcDeadDisp
             tbx_adopt.ImeMode = ImeMode.Hiragana
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            btn_ok.Enabled = False
         End Try
 
     End Sub
