@@ -96,8 +96,9 @@ Public Class DialogEtcOption
 
             Catch ex As Exception
 
-                ' Any failure returns False, so no folders are made and the dialog stays open
-                ' without a message.
+                ' Any failure shows the error and returns False, so no folders are made and the
+                ' dialog stays open.
+                MessageBox.Show("Systemマスタの更新でエラーが発生しました。" + ex.Message, "Systemマスタ更新", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Update_Mst_system = False
 
             End Try
@@ -145,9 +146,10 @@ Public Class DialogEtcOption
                         End If
                     End If
                 Next
-                ' Only this path is skipped when PARAM begins with INI_VAL_BLANK. Unlike the
-                ' check, surrounding quotes are not stripped here.
+                ' Only this path is skipped when PARAM begins with INI_VAL_BLANK. Otherwise, as in
+                ' the check, surrounding quotes are stripped.
                 If hasKEYWORD AndAlso Not PARAM.StartsWith(INI_VAL_BLANK) Then
+                    PARAM = PARAM.TrimStart(""""c).TrimEnd(""""c)
                     ' Empty PARAM falls back to the executable's drive root plus the default path.
                     ' For example, with the executable under C:\app it becomes "C:\" followed by
                     ' SET_PARAM_IPFORMAT_DEFAULT_PATH.
@@ -195,9 +197,9 @@ Public Class DialogEtcOption
             Dim arrIPconfig() As String = Split(ipstr.Substring(paramStartIndex + appName.Length), vbCrLf)
             For Each ip_line In arrIPconfig
                 ip_line = ip_line.Trim
-                ' A later section header is skipped, not treated as an end. Lines of following
-                ' sections are collected until a comment line or the end of the text.
-                If ip_line.StartsWith(INI_TAG_TITLE_COMMENT) Then
+                ' A later section header or a comment line ends the section; otherwise lines are
+                ' collected until the end of the text.
+                If ip_line.StartsWith(INI_TAG_TITLE_COMMENT) OrElse ip_line.StartsWith(INI_TAG_TITLE_SECTION_BEGIN) Then
                     '行頭が[;]の場合は以降を結果へ含めず
                     Exit For
                 ElseIf Not ip_line = "" AndAlso Not ip_line.StartsWith(INI_TAG_TITLE_SECTION_BEGIN) Then
