@@ -80,6 +80,17 @@ Public Class DialogImgCategoryAddEdit
 
         Else
 
+            '重複チェック
+            Dim category As String = Me.tbx_category.Text
+            Dim rows_dup() As DataRow = m_dt_category.Select(Global.W.ap.jvj() & category.Replace("'", "''") & Global.W.ap.bcr())
+            For Each row_dup As DataRow In rows_dup
+                If row_dup IsNot m_row_edit Then  'dup しているとき
+                    Dim msg As String = Global.W.ap.jvk() & category & Global.W.ap.jug()
+                    MessageBox.Show(msg, Global.W.ap.jvl(), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
+            Next
+
             '更新
             m_row_edit.Item(Global.W.ap.hhn()) = Me.tbx_category.Text
 
