@@ -105,6 +105,18 @@ Public Class DialogImgLargeGrpAddEdit
             _dt_large_group.Rows.Add(new_row)
         Else
             '' [編集登録] の場合
+            Dim edit_name As String = tbx_large_grp.Text
+            For Each dup_row As DataRow In _dt_large_group.Select(field._CATEGORY_ID & " = " & Me._selected_category_id & _
+                                      " AND " & field._LARGE_GROUP_NAME & " = '" & edit_name.Replace("'", "''") & _
+                                      "' AND " & field._DELETE_FLAG & " = 0")
+                If dup_row IsNot Me._editing_row Then
+                    MessageBox.Show(message.err_exist_a & edit_name & message.err_exist_b, _
+                                    message.dialog_title_err_add_record_to_db, _
+                                    MessageBoxButtons.OK, _
+                                    MessageBoxIcon.Information)
+                    Exit Sub
+                End If
+            Next
             Me._editing_row(field._LARGE_GROUP_NAME) = tbx_large_grp.Text
         End If
 
