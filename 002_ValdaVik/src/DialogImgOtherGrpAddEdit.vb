@@ -69,7 +69,7 @@ Public Class DialogImgOtherGrpAddEdit
             Dim str_other_grp As String = tbx_other.Text
             ' Returning leaves the dialog open and the table unchanged so the name can be
             ' corrected.
-            If _other_table.Select(ap.hjc & _small_grp_id & ap.juq & str_other_grp & ap.bcr).Length > 0 Then
+            If _other_table.Select(ap.hjc & _small_grp_id & ap.juq & str_other_grp.Replace("'", "''") & ap.bcr).Length > 0 Then
                 MessageBox.Show(ap.jur + str_other_grp + ap.jug, ap.jus, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If
@@ -87,7 +87,7 @@ Public Class DialogImgOtherGrpAddEdit
         Else
             ''更新
             Dim str_other_grp As String = tbx_other.Text
-            If _other_table.Select(ap.jut & _edit_row(ap.hgr) & ap.juq & str_other_grp & ap.bcr).Length > 0 Then
+            If _other_table.Select(ap.jut & _edit_row(ap.hgr) & ap.juq & str_other_grp.Replace("'", "''") & ap.bcr).Length > 0 Then
                 MessageBox.Show(ap.jur + str_other_grp + ap.jug, ap.jus, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If
