@@ -99,7 +99,7 @@ Public Class DialogImgSmallGrpAddEdit
             Me.mtable.Rows.Add(new_row)
         Else
             Dim str As String = Me.tbx_small_grp.Text
-            Dim rows() As DataRow = Me.mtable.Select(COL_NAME.CAT_ID & CStr(Me.mrow(TABLE_IMG_SMALL_GRP.disp_order)) _
+            Dim rows() As DataRow = Me.mtable.Select(COL_NAME.PARENT_ID & Me.mlarge_grp_id & " AND " & COL_NAME.CAT_ID & CStr(Me.mrow(TABLE_IMG_SMALL_GRP.disp_order)) _
  & " AND " & COL_NAME.GRP_NAME & "='" & str.Replace("'", "''") & "' AND " & COL_NAME.IS_DELETED & "=0")
             If rows.Length > 0 Then
                 MessageBox.Show(str & GROUP_NAME_ADDED, MSGBOX_CAPTION.CAP_1, MessageBoxButtons.OK, MessageBoxIcon.Information)
