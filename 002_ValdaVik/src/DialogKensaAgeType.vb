@@ -49,6 +49,10 @@ Public Class DialogKensaAgeType
 
             ' The values are converted only after confirmation and go into the SQL text as quoted
             ' numbers.
+            If Not IsNumeric(tbx_puppykitty.Text) OrElse Not IsNumeric(tbx_geriatric.Text) Then
+                MessageBox.Show("数値を入力してください。")
+                Exit Sub
+            End If
             Dim puppykitty As Integer = CInt(tbx_puppykitty.Text)
             Dim geriatric As Integer = CInt(tbx_geriatric.Text)
             'DBに登録
