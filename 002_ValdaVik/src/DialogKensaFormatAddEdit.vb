@@ -451,7 +451,7 @@ Public Class DialogKensaFormatAddEdit
             Dim datasource_blood_exam_item As DataRow = Me.dt_mst_blood_exam_item.Select(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_CODE + " = " + CType(medace_item_code_, String))(0)
 
             Dim medace_item_name_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_NAME), String)
-            Dim medace_item_lower_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER), String)
+            Dim medace_item_lower_ As String = If(IsDBNull(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER)), "", CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER), String))
             Dim medace_item_upper_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_UPPER), String)
 
             '追加データセット
@@ -485,7 +485,7 @@ Public Class DialogKensaFormatAddEdit
             Dim datasource_blood_exam_item As DataRow = Me.dt_mst_blood_exam_item.Select(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_CODE + " = " + CType(medace_item_code_, String))(0)
 
             Dim medace_item_name_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_NAME), String)
-            Dim medace_item_lower_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER), String)
+            Dim medace_item_lower_ As String = If(IsDBNull(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER)), "", CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER), String))
             Dim medace_item_upper_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_UPPER), String)
 
             '追加データセット
@@ -553,9 +553,9 @@ Public Class DialogKensaFormatAddEdit
             Dim datasource_blood_exam_item As DataRow = Me.dt_mst_blood_exam_item.Select(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_CODE + " = " + CType(medace_item_code_, String))(0)
 
             ' The type is taken from the master, not from the grid's type column.
-            Dim medace_item_type_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_TYPE), String)
+            Dim medace_item_type_ As String = If(IsDBNull(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_TYPE)), "", CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_TYPE), String))
             Dim medace_item_name_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_NAME), String)
-            Dim medace_item_lower_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER), String)
+            Dim medace_item_lower_ As String = If(IsDBNull(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER)), "", CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_LOWER), String))
             Dim medace_item_upper_ As String = CType(datasource_blood_exam_item(CommonConst.CL_MST_BLOOD_EXAM_MEDACE_ITEM_UPPER), String)
 
             '追加データセット
