@@ -202,8 +202,8 @@ Partial Public Class DialogKensaItemAddEdit
                     dt_kensa_info_all.Rows.Add(new_row)
 
                     ' The sequence is set after Rows.Add, so Count already includes the new row.
-                    ' For example, 5 existing rows become 6, and the new row gets 7.
-                    new_row(ap.KENSA_ITEM_SEQ) = dt_kensa_info_all.Rows.Count + 1
+                    ' For example, 5 existing rows become 6, and the new row gets 6.
+                    new_row(ap.KENSA_ITEM_SEQ) = dt_kensa_info_all.Rows.Count
                 Else
                     ' Edits are written into the caller's DataRow in place. Nothing in this dialog
                     ' restores it, so the caller sees the changes at once.
@@ -349,7 +349,7 @@ Partial Public Class DialogKensaItemAddEdit
         End If
         If str_code <> "" Then
 
-            Dim row() As DataRow = dt_kensa_info_all.Select(ap.KENSA_CODE & str_code & ap.COUNTER)
+            Dim row() As DataRow = dt_kensa_info_all.Select(ap.KENSA_CODE & str_code.Replace("'", "''") & ap.COUNTER)
             If row.Length <> 0 Then
                 Return False
             End If
@@ -366,7 +366,7 @@ Partial Public Class DialogKensaItemAddEdit
         If (edit_row IsNot Nothing) AndAlso (str_name = CStr(edit_row(ap.KENSA_NAME))) Then
             Return True
         End If
-        Dim row() As DataRow = dt_kensa_info_all.Select(ap.KENSA_NAME_SELECT & str_name & ap.COUNTER)
+        Dim row() As DataRow = dt_kensa_info_all.Select(ap.KENSA_NAME_SELECT & str_name.Replace("'", "''") & ap.COUNTER)
         If row.Length <> 0 Then
             Return False
         End If
