@@ -227,7 +227,7 @@ Public Class DialogKensaItemSelect
                wrk_char = "*" OrElse
                wrk_char = "_" OrElse
                wrk_char = "?" Then
-                wrk_char = "%" & wrk_char & "*"
+                wrk_char = "[" & wrk_char & "]"
             End If
 
             dt_search_memo_builder.Append(wrk_char)
