@@ -75,11 +75,11 @@ Partial Class DialogKensaTemp
         '
         'lbl_msg
         '
-        Me.lbl_msg.AutoSize = True
+        Me.lbl_msg.AutoSize = False
         Me.lbl_msg.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl_msg.Location = New System.Drawing.Point(58, 17)
         Me.lbl_msg.Name = "lbl_msg"
-        Me.lbl_msg.Size = New System.Drawing.Size(260, 72)
+        Me.lbl_msg.Size = New System.Drawing.Size(260, 92)
         Me.lbl_msg.TabIndex = 54
         Me.lbl_msg.Text = "以下に保存された履歴があります。新規の場合には保存は成" & _
     "功、または失敗の後、履歴を消してください"
