@@ -55,12 +55,12 @@ Public Class DialogKensaUser
         cbbx_kind3.Items.AddRange(Kaisou.ToArray)
         cbbx_kind4.Items.AddRange(Kaisou.ToArray)
 
-        Using adp_us As New SqlClient.SqlDataAdapter("SELECT * FROM " & MST_BLOOD_EXAM_USER, DB_Req)
+        Using adp_us As New SqlClient.SqlDataAdapter("SELECT * FROM " & MST_BLOOD_EXAM_USER & " ORDER BY no", DB_Req)
 
             adp_us.Fill(dt)
 
             For i As Integer = 1 To 4
-                ' Slot i reads row i-1 of the unordered result, so the table needs at least four
+                ' Slot i reads row i-1 of the result ordered by no, so the table needs at least four
                 ' rows or this throws. Checking a box here fires cbx_is_use_CheckedChanged, which
                 ' enables the slot and fills its name and job type from dt.
                 If CBool(dt.Rows(i - 1).Item("is_use")) = True Then
@@ -136,10 +136,11 @@ Public Class DialogKensaUser
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     da_dfc.Close()
+                    Return
                 End Try
             End Using
 
-            ' Reached whether or not the batch succeeded, because the error is only shown in a
+            ' Reached only when the batch succeeded; on an error the dialog stays open after the
             ' message box.
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
