@@ -66,6 +66,7 @@ Public Class DialogPvntAntibodyEdit
 
         Catch ex As Exception
             MessageBox.Show(msg_err_openform & ex.Message, vbNullString, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End Try
 
     End Sub
