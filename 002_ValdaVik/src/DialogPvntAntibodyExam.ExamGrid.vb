@@ -260,7 +260,8 @@ Partial Public Class DialogPvntAntibodyExam
             Dim ExaminfoRow As DataRow = ExaminfoRo(0)
 
             '編集ダイアログの表示
-            If (New DialogPvntAntibodyEdit(ExamRow, ExaminfoRow)).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Using dlg As New DialogPvntAntibodyEdit(ExamRow, ExaminfoRow)
+            If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 '行の再選択
                 Dim selRow As Integer = Me.c1fg_abt_result.Row
 
@@ -273,6 +274,7 @@ Partial Public Class DialogPvntAntibodyExam
                 'データの変更があった事を設定
                 HasChanges = True
             End If
+            End Using
 
         Catch ex As Exception
 
@@ -599,7 +601,8 @@ Partial Public Class DialogPvntAntibodyExam
 
         ' The grid is refilled only after an OK result, using the combo text as the animal kind
         ' code.
-        If (New DialogPvntVacChkEdit(DtExmKenRow)).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        Using dlg As New DialogPvntVacChkEdit(DtExmKenRow)
+        If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '行の再選択
             Dim selRow As Integer = Me.c1fg_vacchk.Row
 
@@ -613,6 +616,7 @@ Partial Public Class DialogPvntAntibodyExam
             HasChanges = True
 
         End If
+        End Using
 
     End Sub
 
