@@ -27,6 +27,9 @@ Public Class DialogPvntFilaria
     Try
       dpt_v_cmd.Fill(kind_dt)
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
+      Me.DialogResult = Windows.Forms.DialogResult.Cancel
+      Exit Sub
     Finally
       If dpt_v_cmd IsNot Nothing Then
         dpt_v_cmd.Dispose()
@@ -38,6 +41,9 @@ Public Class DialogPvntFilaria
     Try
       fila_v_cmd.Fill(fila_dt)
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
+      Me.DialogResult = Windows.Forms.DialogResult.Cancel
+      Exit Sub
     Finally
       If fila_v_cmd IsNot Nothing Then
         fila_v_cmd.Dispose()
@@ -122,7 +128,10 @@ Public Class DialogPvntFilaria
   ''' </summary>
   Private Sub btn_add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
     EraseNotice()
-    Dim resultDiag As DialogResult = (New DialogPvntFilariaAddEdit(fila_dt, cbbx_kind.Text, Nothing)).ShowDialog(Me)
+    Dim resultDiag As DialogResult
+    Using addDiag As New DialogPvntFilariaAddEdit(fila_dt, cbbx_kind.Text, Nothing)
+      resultDiag = addDiag.ShowDialog(Me)
+    End Using
     If resultDiag = Windows.Forms.DialogResult.OK Then
       FilaListSet()
       ' Selects the last grid row. That row is the new entry only when it sorts last and belongs
@@ -146,7 +155,10 @@ Public Class DialogPvntFilaria
     ' The order value is the lookup key and is expected to match exactly one row. With no match,
     ' (0) throws.
     Dim filaRow As DataRow = fila_dt.Select(StringD.FILA_ORDER_FILTER & critiD)(0)
-    Dim resultDiag As DialogResult = (New DialogPvntFilariaAddEdit(fila_dt, cbbx_kind.Text, filaRow)).ShowDialog(Me)
+    Dim resultDiag As DialogResult
+    Using editDiag As New DialogPvntFilariaAddEdit(fila_dt, cbbx_kind.Text, filaRow)
+      resultDiag = editDiag.ShowDialog(Me)
+    End Using
     If resultDiag = Windows.Forms.DialogResult.OK Then
       FilaListSet()
       ' The row is found again by its order value, because the rebuild changes grid positions.
@@ -246,6 +258,7 @@ Public Class DialogPvntFilaria
         seqNum *= -1
       End If
     Next
+    fila_edited = True
 
   End Sub
 
@@ -371,7 +384,12 @@ Public Class DialogPvntFilaria
     Dim insQueArr As New List(Of Integer)
     ' delQueArr receives ids present both in the database and in fila_dt. insQueArr receives ids
     ' that exist only in the database.
-    select_del_ins(delQueArr, insQueArr)
+    Try
+      select_del_ins(delQueArr, insQueArr)
+    Catch ex As Exception
+      MessageBox.Show(ex.Message)
+      Return False
+    End Try
 
     Dim conn As New SqlClient.SqlConnection(ConnectionString)
 
@@ -407,6 +425,9 @@ Public Class DialogPvntFilaria
         result = False
       End Try
       conn.Close()
+    Catch ex As Exception
+      MessageBox.Show(ex.Message)
+      result = False
     Finally
       If conn IsNot Nothing Then
         conn.Dispose()
