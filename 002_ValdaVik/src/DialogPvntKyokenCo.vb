@@ -103,6 +103,7 @@ Public Class DialogPvntKyokenCo
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            btn_ok.Enabled = False
             Exit Sub
         End Try
     End Sub
