@@ -33,6 +33,8 @@ Public Class DialogPvntKyokenManufacturer
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            btn_ok.Enabled = False
         End Try
     End Sub
 
@@ -76,11 +78,13 @@ Public Class DialogPvntKyokenManufacturer
                     cmd.Transaction = c.BeginTransaction()
                     cmd.CommandText = ap.bcu & ad.j & ap.bcv
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = sb1.ToString
-                    For i As Integer = 0 To names.Count - 1
-                        cmd.Parameters.AddWithValue("@t" & i, names(i))
-                    Next
-                    cmd.ExecuteNonQuery()
+                    If names.Count > 0 Then
+                        cmd.CommandText = sb1.ToString
+                        For i As Integer = 0 To names.Count - 1
+                            cmd.Parameters.AddWithValue("@t" & i, names(i))
+                        Next
+                        cmd.ExecuteNonQuery()
+                    End If
                     cmd.Transaction.Commit()
 
                 End Using
