@@ -53,7 +53,7 @@ Public Class DialogPvntKyokenPostPoneAddEdit
         '事由内容
         '背景色（フォーカス取得、喪失）
         AddHandler tbx_reason.Enter, AddressOf ChangeControlBackColor_Enter
-        AddHandler tbx_reason.Enter, AddressOf TextBoxTextChangedCheck            '変更
+        AddHandler tbx_reason.TextChanged, AddressOf TextBoxTextChangedCheck            '変更
         AddHandler tbx_reason.Leave, AddressOf ChangeControlBackColor_Leave
         '入力制限
         AddHandler tbx_reason.KeyPress, Sub(sender As Object, e As KeyPressEventArgs)
@@ -87,8 +87,9 @@ Public Class DialogPvntKyokenPostPoneAddEdit
         If Me.row_ Is Nothing Then
             Dim row As DataRow = dt.NewRow
             ' The new number is the highest existing number plus one, e.g. 1, 2, 5 gives 6. An
-            ' empty table has no row (0) to read, so this throws.
-            row(common_const.printdecide_no) = CInt(dt.Select(Nothing, common_const.printdecide_no & " DESC")(0)(common_const.printdecide_no)) + 1
+            ' empty table starts at 1.
+            Dim sorted As DataRow() = dt.Select(Nothing, common_const.printdecide_no & " DESC")
+            row(common_const.printdecide_no) = If(sorted.Length = 0, 1, CInt(sorted(0)(common_const.printdecide_no)) + 1)
             row(common_const.printdecide_mm_reason) = Me.tbx_reason.Text
             ' The row is counted before it is added, so three rows give list position 4.
             row(common_const.list_num) = dt.Rows.Count + 1
