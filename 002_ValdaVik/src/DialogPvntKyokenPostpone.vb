@@ -35,6 +35,8 @@ Public Class DialogPvntKyokenPostpone
                 c1fg.Row = c1fg.Rows.Fixed
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            btn_ok.Enabled = False
         End Try
     End Sub
     Private Sub DialogPvntKyokenPostpone_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
