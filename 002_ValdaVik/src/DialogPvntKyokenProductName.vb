@@ -34,6 +34,8 @@ Public Class DialogPvntKyokenProductName
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            btn_ok.Enabled = False
         End Try
 
     End Sub
@@ -253,6 +255,7 @@ Public Class DialogPvntKyokenProductName
             dr("Seq") = seq
             seq += 1
         Next
+        isDirty = True
 
         ' 選択されていた行を随時更新
         Dim RowIndex As Integer = c1fg.Row
