@@ -231,6 +231,8 @@ Public Class DialogPvntPrtFilaKensaCo
             ' 1..n order.
             result_Row(col) = 1 + i - grid.Rows.Fixed
         Next
+
+        frm_edited = True
     End Sub
 
     Private Sub c1fg_fila_kensa_co_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles c1fg_fila_kensa_co.DoubleClick
