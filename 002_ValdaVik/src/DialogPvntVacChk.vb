@@ -211,8 +211,11 @@ Public Class DialogPvntVacChk
                 End If
             End Using
         Catch ex As Exception
-            ' A read failure leaves the box blank and the dialog stays open.
+            ' A read failure is shown and the dialog closes without saving.
             tbx_ryokin_no.Text = ""
+            MessageBox.Show(ex.Message)
+            Me.DialogResult = DialogResult.Cancel
+            Me.Close()
         End Try
 
         '使用する単一現金箱（tbx_ryokin_no）を指定
