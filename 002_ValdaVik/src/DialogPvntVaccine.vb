@@ -21,11 +21,13 @@ Partial Public Class DialogPvntVaccine
 
     Private Sub DialogPvntVaccine_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A load error is caught silently, and the dialog then opens with whatever rows were read.
+        ' If the vaccine table cannot be read, OK is disabled so nothing is saved.
         Dim adapter1 As New SqlDataAdapter(SQL_SELECT_ALL_FROM + MST_PVNT_VACCINE, ConnectionString)
         Try
             adapter1.Fill(n_dt_mst_pvnt_vaccine)
         Catch ex As Exception
             'DB Error
+            btn_ok.Enabled = False
         Finally
             If adapter1 IsNot Nothing Then
                 adapter1.Dispose()
