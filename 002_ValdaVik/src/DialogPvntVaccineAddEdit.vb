@@ -55,6 +55,7 @@ Public Class DialogPvntVaccineAddEdit
         ' This repeats the edit-mode filling above with the same row values, so it must run after
         ' them or leave them unchanged. It also adds handlers, so calling it twice would attach
         ' them twice.
+        Initialize_RecodLabel_Ryokin()
         Initialize_TextBox_ryokin()
 
     End Sub
