@@ -62,6 +62,7 @@ Public Class DialogReserveDates
     Private Function UpdateEffectiveMonths() As Boolean
         UpdateEffectiveMonths = False
 
+        Try
         Using conn As New SqlConnection(MST_CONNECTION_STRING)
             Dim comm As SqlCommand = conn.CreateCommand
             conn.Open()
@@ -85,5 +86,9 @@ Public Class DialogReserveDates
             End Try
             conn.Close()
         End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            UpdateEffectiveMonths = False
+        End Try
     End Function
 End Class
