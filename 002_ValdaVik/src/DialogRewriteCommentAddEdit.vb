@@ -240,10 +240,11 @@ Public Class DialogRewriteCommentAddEdit
                 Else
                     Dim line As String = bin.GetString(bytes, i, line_char_num)
 
-                    ' If the decoded chunk ends in a null character, it is decoded again one byte
-                    ' shorter. Stepping i back by one makes that dropped byte start the next
-                    ' chunk.
-                    If line.EndsWith(ControlChars.NullChar) Then
+                    ' If the chunk ends inside a two-byte character (it no longer encodes back to
+                    ' the same bytes), it is decoded again one byte shorter. Stepping i back by one
+                    ' makes that dropped byte start the next chunk.
+                    If bin.GetByteCount(line) <> line_char_num OrElse
+                        bin.GetBytes(line)(line_char_num - 1) <> bytes(i + line_char_num - 1) Then
                         line = bin.GetString(bytes, i, line_char_num - 1)
                         i = i - 1
                     End If
