@@ -195,7 +195,7 @@ Public Class DialogRewriteTestPrint
                             ' FMT_PRT_DRIVER_HI model, 9 for any other.
                             bBuf = Encoding.GetEncoding(My.Resources.MAG_WRITE_CHARCODE).GetBytes(Space(row_byte - 1))
                         End If
-                        rtcode = CRWLPrintL(bData(0), If(line_total = line_no, &H30, &H31), If(print_sequence_flag = True, &H31, &H30), CByte(line_no), bBuf(0))
+                        rtcode = CRWLPrintL(bData(0), If(line_total = line_no OrElse line_no = 20, &H30, &H31), If(print_sequence_flag = True, &H31, &H30), CByte(line_no), bBuf(0))
 
                         If rtcode <> 0 Then
                             MessageBox.Show(getDecordDLLReturnCode(rtcode), My.Resources.DMSG080_PRINT_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -238,7 +238,7 @@ Public Class DialogRewriteTestPrint
                 Return False                             '処理一覧に戻る
                 '-----------------------------------------------------------
             Else                           '装置エラー
-                Return True
+                Return False
             End If
         End If
 
