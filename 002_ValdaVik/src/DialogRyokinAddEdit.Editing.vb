@@ -121,7 +121,7 @@ Partial Public Class DialogRyokinAddEdit
 
         ' A suffix below ext_ryokin_no_suff is refused, and the message is formatted with that
         ' lower limit.
-        If CInt(tbx_ryokin_no_suff.Text) < ext_ryokin_no_suff Then
+        If CInt(NZ0(tbx_ryokin_no_suff.Text)) < ext_ryokin_no_suff Then
             lbl_warn_item.Text = String.Format(ap.no_suff_div, ext_ryokin_no_suff)
             BlinkLabel(lbl_warn_item)
             Exit Sub
@@ -483,7 +483,8 @@ Partial Public Class DialogRyokinAddEdit
 
         ' Both display symbols are removed before CDec, so the box holds a plain number while it
         ' has focus.
-        tb.Text = CStr(CDec(tb.Text.Replace(ap.slash, "").Replace(ap.round_fraction, "")))
+        Dim plain As String = tb.Text.Replace(ap.slash, "").Replace(ap.round_fraction, "")
+        tb.Text = If(plain = "", plain, CStr(CDec(plain)))
         restoreStringToTextbox(tb)
 
         ' マウス操作でフォーカスした場合はクリック時にも処理する
