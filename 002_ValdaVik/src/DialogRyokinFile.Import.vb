@@ -171,7 +171,7 @@ Partial Public Class DialogRyokinFile
                 ' because the header row is never added to the list.
                 If masterFurikomi.Contains(allcode) Then
                     errorMsg = ap.ezk &
-                   masterFurikomi.IndexOf(allcode) + 1 & ap.bcs & row + 1 & ap.ezl & allcode
+                   masterFurikomi.IndexOf(allcode) + 2 & ap.bcs & row + 1 & ap.ezl & allcode
                     Return False
                 End If
 
@@ -422,8 +422,8 @@ Partial Public Class DialogRyokinFile
             Return False
         End If
 
-        ' CInt rounds first, so -0.4 becomes 0 and passes, while -0.6 becomes -1 and is rejected.
-        If CInt(taisyokusinHeikin) < 0 Then
+        ' The value is compared without rounding, so any negative value, e.g. -0.4, is rejected.
+        If CDbl(taisyokusinHeikin) < 0 Then
             errorMsg = ap.eyt & row + 1 & ap.eyr & taisyokusinHeikin
             Return False
         End If
@@ -493,9 +493,9 @@ Partial Public Class DialogRyokinFile
             Return False
         End If
 
-        ' A rate of 0 disables the cap. CInt rounds the amount before comparing, so "5.4" against
+        ' A rate of 0 disables the cap. The amount is rounded before comparing, so "5.4" against
         ' a rate of 5 passes here and is then rejected as a fraction below.
-        If CInt(rishiRitu) > 0 AndAlso CInt(value) > CInt(rishiRitu) Then
+        If CInt(rishiRitu) > 0 AndAlso Math.Round(CDbl(value)) > CInt(rishiRitu) Then
             errorMsg = ap.brn & colName & ap.eyo & row + 1 & ap.eyk & rishiRitu & ap.btu & colName & ap.bow & value
             Return False
         End If
