@@ -386,7 +386,7 @@ Partial Public Class DialogRyokinFile
                                     ByRef p_errDesc As String) As Boolean
 
         '運賃コードの桁数・範囲チェック
-        If Not (p_ryokinCode.Length = 5) And Not IsNumeric(p_ryokinCode) Then
+        If Not (p_ryokinCode.Length = 5) OrElse Not IsNumeric(p_ryokinCode) Then
             Return False
         ElseIf CInt(p_ryokinCode) <= 9999 OrElse CInt(p_ryokinCode) >= 90000 Then
             Return False
