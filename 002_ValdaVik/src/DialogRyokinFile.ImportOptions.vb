@@ -151,7 +151,7 @@ Partial Public Class DialogRyokinFile
         End If
 
         ' If there are more than 1 sheets in the Excel file then display dialog for user select one sheet
-        Dim dlg_sheetnames As New DialogSelectExcelSheet(sheetNames)
+        Using dlg_sheetnames As New DialogSelectExcelSheet(sheetNames)
         ' Cancelling the sheet selection returns False without a message.
         If dlg_sheetnames.ShowDialog() = DialogResult.OK Then
             ' Get data in selected sheet
@@ -167,6 +167,7 @@ Partial Public Class DialogRyokinFile
 
             Return readFileData_v1(pathReadFile, currSheet)
         End If
+        End Using
 
         Return False
 
@@ -313,15 +314,15 @@ Partial Public Class DialogRyokinFile
             Return False
         End Try
 
-        ' If data have not row
-        If tblReadData.Rows.Count = 0 Then
-            MessageBox.Show(ERROR_SHEET_IMPORT_HAS_NO_DATA & sheet.Name & "運賃", ERROR_SYSTEM_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Return False
-        End If
-
         If blnIsLessCol Then
             MessageBox.Show(MSG_STOP_CHECK_FILE_FORMAT_FAILURE & nColCount & ERROR_SHEET_IMPORT_FORMAT_IS_INVALID & _
                             READ_COLUMN_COUNT & MSG_COLUMN_COUNT_OR & READ_COLUMN_COUNT_SHISHO_AND_HIN, MSG_INVALID_TEMPLATE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return False
+        End If
+
+        ' If data have not row
+        If tblReadData.Rows.Count = 0 Then
+            MessageBox.Show(ERROR_SHEET_IMPORT_HAS_NO_DATA & sheet.Name & "運賃", ERROR_SYSTEM_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return False
         End If
 
