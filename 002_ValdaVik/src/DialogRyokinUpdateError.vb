@@ -58,6 +58,7 @@ Public Class DialogRyokinUpdateError
 
                 ' フォームの高さをメッセージ1行分縮める
                 Me.Height -= 50
+                Me.lbl_msg2.Visible = False
 
             End If
 
@@ -94,6 +95,7 @@ Public Class DialogRyokinUpdateError
                 ' 警告メッセージ2は警告メッセージ1の領域に表示する。この場合はフォームの高さを1行分縮める。
                 target_lbl = Me.lbl_msg1
                 Me.Height -= 50
+                Me.lbl_msg2.Visible = False
             Else
                 ' 料金データエラーが設定されている場合
                 target_lbl = Me.lbl_msg2
