@@ -189,8 +189,11 @@ Public Class DialogSpecDiagList
         For Each row_category As DataRow In selected_row_category
 
             Dim category_diag_id As Integer = CInt(row_category.Item(SCHEMA_MST_DIAG_CATEGORY.diag_id))
-            ' Every category row needs a non-null diag_id_anicom here, or CInt throws.
-            Dim category_diag_id_anicom As Integer = CInt(row_category.Item(SCHEMA_MST_DIAG_CATEGORY.diag_id_anicom))
+            ' A null diag_id_anicom is shown as an empty cell.
+            Dim category_diag_id_anicom As Object = Nothing
+            If Not IsDBNull(row_category.Item(SCHEMA_MST_DIAG_CATEGORY.diag_id_anicom)) Then
+                category_diag_id_anicom = CInt(row_category.Item(SCHEMA_MST_DIAG_CATEGORY.diag_id_anicom))
+            End If
             Dim category_diag_name As String = CStr(row_category.Item(SCHEMA_MST_DIAG_CATEGORY.diag_name))
             Dim category_sequence As Integer = CInt(row_category.Item(SCHEMA_MST_DIAG_CATEGORY.sequence))
 
@@ -363,7 +366,7 @@ Public Class DialogSpecDiagList
             Next
 
             Dim selected_row_diagName() As DataRow = _
-                        m_dtName.Select(SCHEMA_MST_DIAG_NAME.diag_id & "=" & CStr(selected_category_diagID_anicom))
+                        m_dtName.Select(SCHEMA_MST_DIAG_NAME.diag_id & "=" & CStr(selected_category_diagID))
             For Each row_diagName As DataRow In selected_row_diagName
                 m_dtName.Rows.Remove(row_diagName)
             Next
