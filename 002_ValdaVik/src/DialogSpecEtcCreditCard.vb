@@ -242,6 +242,7 @@ Public Class DialogSpecEtcCreditCard
         'グリッド描画
         DrawCreditCardGrid()
         c1fg_creditcard.Row = row_index
+        _is_change = True
 
     End Sub
 
