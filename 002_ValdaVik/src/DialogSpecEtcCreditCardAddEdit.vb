@@ -43,8 +43,9 @@ Public Class DialogSpecEtcCreditCardAddEdit
         If row_edit Is Nothing Then
             Dim new_row As DataRow = dt_creditcard.NewRow
             ' The new entry takes the highest N_Sort plus one, so it lands at the end of the order
-            ' (highest 5 gives 6). An empty table has no row 0 here and throws.
-            new_row(N_Sort) = CInt(dt_creditcard.Select(Nothing, N_Sort + Desc)(0).Item(N_Sort)) + 1
+            ' (highest 5 gives 6). An empty table starts at 1.
+            Dim rows_sorted As DataRow() = dt_creditcard.Select(Nothing, N_Sort + Desc)
+            new_row(N_Sort) = If(rows_sorted.Length = 0, 0, CInt(rows_sorted(0).Item(N_Sort))) + 1
             new_row(NM_Creditcard) = tbx_name.Text
             new_row(N_Tbl_Status) = 1
             ' The count is taken before the Add, so with 4 rows the new row gets 5.
