@@ -146,7 +146,11 @@ Public Class DialogSpecEtcTax
             End Select
             ' The text box accepts at most two characters (MaxLength 2), so a parsed rate lies
             ' between 0 and 99.
-            Dim tax_rate As Integer = CInt(Me.tbx_tax_rate.Text)
+            Dim tax_rate As Integer
+            If Not Integer.TryParse(Me.tbx_tax_rate.Text, tax_rate) Then
+                Me.tbx_tax_rate.Focus()
+                Return
+            End If
             ' Load always checks one radio button per group, so these chains always assign a code.
             Dim tax_round As Integer
             If rbtn_outtax_round1.Checked Then
