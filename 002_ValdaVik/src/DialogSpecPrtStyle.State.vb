@@ -53,7 +53,7 @@ Partial Public Class DialogSpecPrtStyle
             Dim _b5b6_x_y() As String = ach.Rows(0).Item(ap.ikx).ToString.Split(CChar(","))
             .updown_B5B6_x.Value = _b5b6_x_y(0).ToInt
             .updown_B5B6_y.Value = _b5b6_x_y(1).ToInt
-            .lbl_format_disp.Text = .tbx_deposit.Text   'デフォルト 預り金表示
+            If .rbtn_carryover.Checked Then .lbl_format_disp.Text = FORMAT_6 Else .lbl_format_disp.Text = .tbx_deposit.Text   'デフォルト 預り金表示
         End With
     End Sub
 End Class
