@@ -138,7 +138,7 @@ Public Class DropDownItemRyokin
 
     Private Sub timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If Me.Size.Height < total_height Then   'フォームが展開しきるまでループ
-            Me.Size = New Size(fix_width, Me.Height + open_speed)
+            Me.Size = New Size(Me.Width, Me.Height + open_speed)
             Me.Refresh()
         Else
             Timer1.Enabled = False              'すべて展開したらTimer要素を終了
