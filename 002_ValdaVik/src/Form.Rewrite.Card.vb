@@ -47,12 +47,15 @@ Partial Public Class FormRewriteCard
 
                     Dim buf As String = utf8.GetString(bytetext, textindex, maxcharsize)
 
-                    ' When the fixed-size slice decodes to an empty string, take one byte fewer
-                    ' and step the index back one, so the next chunk starts at the dropped byte.
-                    If buf = "" Then
-                        buf = utf8.GetString(bytetext, textindex, maxcharsize - 1)
-                        textindex -= 1
-                    End If
+                    ' When the fixed-size slice ends in a replacement character, take bytes off
+                    ' the end until it decodes cleanly and step the index back as many, so the
+                    ' next chunk starts at the first dropped byte.
+                    Dim cut As Integer = 0
+                    While buf.EndsWith(ChrW(&HFFFD)) AndAlso cut < maxcharsize - 1
+                        cut += 1
+                        buf = utf8.GetString(bytetext, textindex, maxcharsize - cut)
+                    End While
+                    textindex -= cut
                     result.Add(buf)
 
                 Else
@@ -136,6 +139,9 @@ Partial Public Class FormRewriteCard
     End Sub
 
     Private Sub btn_edit_co_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_edit_co.Click
+        If c1fg_co.Row < c1fg_co.Rows.Fixed Then
+            Exit Sub
+        End If
         Dim cono As Integer = CInt(c1fg_co(c1fg_co.Row, ""))
         ' The record number shown in the grid row must exist in dt_co, because the first match is
         ' taken.
@@ -239,6 +245,7 @@ Partial Public Class FormRewriteCard
                 proc.Close()
             End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The label and cursor are reset on every exit path, including a failed start.
             lbl_info.Text = ""
