@@ -49,7 +49,7 @@ Public Class FormCashDrawer
                     '----------------------------
                     ' マスタにキャッシュドロア設定がない場合登録
                     '----------------------------
-                    sql = "insert into " + DB.TBL_MASTER + " values(" + CStr(CODE.cashdrawer) + ", '0', '" + port_no_default + "' )"
+                    sql = "insert into " + DB.TBL_MASTER + " (" + TBLFLD.f_marbnum + ", " + TBLFLD.f_marval + ", " + TBLFLD.f_note + ") values(" + CStr(CODE.cashdrawer) + ", '0', '" + port_no_default + "' )"
                     cm.CommandText = sql
                     cm.ExecuteNonQuery()
                     sql = "select * from " + DB.TBL_MASTER + " where " + TBLFLD.f_marbnum + " = " + CStr(CODE.cashdrawer)
@@ -65,6 +65,7 @@ Public Class FormCashDrawer
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Return
         End Try
         set_form_value(Me.dt_initial.Rows(0))
     End Sub
@@ -220,8 +221,8 @@ Public Class FormCashDrawer
                     cn.Open()
                     Dim cm As New SqlCommand(sql.ToString, cn)
                     ' Only the digits are stored, e.g. "COM3" becomes "3". An empty port stores
-                    ' flag.True instead. set_form_value reads the digits back with a "COM" prefix.
-                    cm.Parameters.AddWithValue("@note", CStr(If(port_no = "", flag.True, port_no.Replace("COM", ""))))
+                    ' an empty string instead. set_form_value reads the digits back with a "COM" prefix.
+                    cm.Parameters.AddWithValue("@note", CStr(If(port_no = "", "", port_no.Replace("COM", ""))))
                     cm.ExecuteNonQuery()
                 End Using
 
