@@ -192,6 +192,7 @@ Partial Public Class FormClinicData
     ''' <remarks></remarks>
     Private Sub GetClinicData()
         'クリニック情報取得
+        dt_clinic = New DataTable
         Using ad = New SqlDataAdapter(setQuery(Letters.master, MST_CLINIC), ConString)
             ad.Fill(dt_clinic)
             ' The form still opens when the table is empty, and setClinic then leaves every
