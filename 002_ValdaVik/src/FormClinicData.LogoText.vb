@@ -203,6 +203,7 @@ Partial Public Class FormClinicData
             End If
         Else
             lbl_logo_subtitle.Visible = False
+            lbl_logo_L_subtitle.Visible = False
         End If
         MakeLabe()
     End Sub
@@ -268,7 +269,7 @@ Partial Public Class FormClinicData
 
             ' TIFF is decoded through GetDecodeLogo and then recorded as PNG, so the stored type
             ' matches the bytes that are kept.
-            If _logo_type = My.Resources.SLASH1 & My.Resources.TIFF Then
+            If _logo_type.Equals(My.Resources.SLASH1 & My.Resources.TIFF, StringComparison.CurrentCultureIgnoreCase) Then
 
                 _byt_logo = GetDecodeLogo(openLogoimg.FileName)
                 _logo_type = My.Resources.SLASH1 & My.Resources.PNG
@@ -290,12 +291,17 @@ Partial Public Class FormClinicData
                 ' The image is stretched to PictureBox1's size without keeping its aspect ratio.
                 ' For example, a 400x100 file drawn into a 200x200 box is squashed horizontally
                 ' and stretched vertically.
-                g.DrawImage(ic.ConvertFrom(_byt_logo), 0, 0, mybmp1.Width, mybmp1.Height)
+                Using src As Image = CType(ic.ConvertFrom(_byt_logo), Image)
+                    g.DrawImage(src, 0, 0, mybmp1.Width, mybmp1.Height)
+                End Using
                 g.Dispose()
 
+                Dim oldbm As Image = _logobm
                 _logobm = CType(mybmp1.Clone(), Image)
+                mybmp1.Dispose()
 
                 pbx_userlogo.Image = _logobm
+                If oldbm IsNot Nothing Then oldbm.Dispose()
 
                 ' The stored bytes are re-encoded from the resized preview bitmap, not taken from
                 ' the chosen file. So the saved logo always has PictureBox1's width and height.
@@ -353,7 +359,9 @@ Partial Public Class FormClinicData
             g.Dispose()
 
             'ロゴの設定がある項目はそこに反映
+            Dim old1 As Image = pbx_logo.Image
             pbx_logo.Image = mybmp1
+            If old1 IsNot Nothing Then old1.Dispose()
             pbx_logo.Refresh()
         End Using
 
@@ -367,9 +375,12 @@ Partial Public Class FormClinicData
             g.Dispose()
 
             'ロゴの設定がある項目はそこに反映
+            Dim old2 As Image = pbx_logo_L.Image
             pbx_logo_L.Image = mybmp2
+            If old2 IsNot Nothing Then old2.Dispose()
             pbx_logo_L.Refresh()
         End Using
+        mf.Dispose()
 
     End Sub
 
