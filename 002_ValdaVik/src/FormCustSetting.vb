@@ -19,6 +19,7 @@ Public Class FormCustSetting
         W.CommonModule.EraseNotice() 'お知らせ初期化
         Dim form As New DialogCustDmUserDef
         Dim result As DialogResult = form.ShowDialog(Me)
+        form.Dispose()
         ' Masters reload only on OK; a cancelled edit leaves the notice cleared.
         If result = Windows.Forms.DialogResult.OK Then
             W.CommonModule.Refreshad(W.ClsConst.MST_DM_USERDEF)
@@ -34,6 +35,7 @@ Public Class FormCustSetting
         W.CommonModule.EraseNotice() 'お知らせ初期化
         Dim form As New DialogCustTypeNextReason
         Dim result As DialogResult = form.ShowDialog(Me)
+        form.Dispose()
         If result = Windows.Forms.DialogResult.OK Then
             ' This dialog edits both tables, so both are reloaded.
             W.CommonModule.Refreshad(W.ClsConst.MST_CUSTTYPE)
