@@ -102,6 +102,7 @@ Public Class FormDmLabel
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
+                    Exit Sub
                 End Try
                 cnn.Close()
             End Using
@@ -258,6 +259,7 @@ Public Class FormDmLabel
         If FP.is_printed Then
             W.ShowNotice(ap.ify, Me)
         End If
+        FP.Dispose()
 
     End Sub
 
