@@ -243,6 +243,7 @@ Partial Public Class FormDmPostCard
             ' The preview is rebuilt from the layout on every refresh, so each += offset below
             ' starts from the layout position and offsets never add up across refreshes.
             _vsrPreview.CopyFrom(_vsrLayout)
+            RemoveHandler _vsrPreview.ReportError, AddressOf Report_ReportError
             AddHandler _vsrPreview.ReportError, AddressOf Report_ReportError
             ' When the box is unchecked, the mark keeps the visibility it has in the layout copy.
             If cbx_postpaid.Checked Then
