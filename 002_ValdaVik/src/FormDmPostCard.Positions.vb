@@ -200,6 +200,9 @@ Partial Public Class FormDmPostCard
 
         If adk IsNot Nothing Then
             '描画用領域
+            If adl IsNot Nothing Then
+                adl.Dispose()
+            End If
             adl = New Bitmap(adk.Width, adk.Height)
             'Graphicsオブジェクトの作成
             Dim g As Graphics = Graphics.FromImage(adl)
@@ -259,7 +262,7 @@ Partial Public Class FormDmPostCard
 
             gbx_postpaid.Enabled = True
 
-            pbx_postpaid.Image = adk
+            pbx_postpaid.Image = adl
         Else
             gbx_postpaid.Enabled = False
 
@@ -559,8 +562,9 @@ Partial Public Class FormDmPostCard
         Global.W.CommonModule.EraseNotice()
 
         ' adi is passed to the print-settings dialog, which is shown modally over this form.
-        Dim frm As New DialogDmPrtSetting(adi)
-        frm.ShowDialog(Me)
+        Using frm As New DialogDmPrtSetting(adi)
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub adr(ByVal sender As Object, ByVal e As C1.C1Report.ReportEventArgs)
