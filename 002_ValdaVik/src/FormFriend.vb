@@ -94,12 +94,12 @@ Public Class FormFriend
 
                 adapter.ExecuteNonQuery()
 
-                ' Parameters are added to this same command while the text is built, so the whole
-                ' insert batch runs in one ExecuteNonQuery.
+                ' Parameters are added to this same command while the text is built, and each row's
+                ' insert runs on it inside the transaction as soon as it is built.
                 adapter.CommandText = CreateInsertSQL(adapter)
 
-                ' When tbl has no rows the insert text is empty, so only the delete runs and the
-                ' saved table ends up empty.
+                ' Any insert text still returned is run here. When tbl has no rows only the delete
+                ' runs and the saved table ends up empty.
                 If adapter.CommandText <> "" Then
                     adapter.ExecuteNonQuery()
                 End If
@@ -164,6 +164,10 @@ Public Class FormFriend
             sql_insert.Append(", " + AddInsertParameter(cmd, i, 8, CStr(dr(TBL_FRIEND_COL_TEL))))
             sql_insert.Append(", " + AddInsertParameter(cmd, i, 9, CStr(dr(TBL_FRIEND_COL_TEL_NAISEN))))
             sql_insert.Append(") ")
+            cmd.CommandText = sql_insert.ToString()
+            cmd.ExecuteNonQuery()
+            cmd.Parameters.Clear()
+            sql_insert.Length = 0
             i += 1
         Next
 
