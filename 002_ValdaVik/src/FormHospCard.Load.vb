@@ -288,13 +288,14 @@ Partial Public Class FormHospCard
     ''' <remarks></remarks>
     Private Sub ReadDefaultSetting()
         ' The Open call sits outside the Try, so a connection failure propagates to the caller,
-        ' while any error raised inside GetDefaultSetting is swallowed below.
+        ' and any error raised inside GetDefaultSetting is passed on to the caller as well.
         Using cn As New SqlConnection(AutoConfig.AdminConnectionString)
             cn.Open()
             Dim cmd As SqlCommand = cn.CreateCommand()
             Try
                 GetDefaultSetting(cmd)
             Catch ex As Exception
+                Throw
             Finally
                 cn.Close()
             End Try
