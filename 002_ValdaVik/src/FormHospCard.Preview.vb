@@ -109,7 +109,7 @@ Partial Public Class FormHospCard
 
                 '画像を縮小して描画する
                 g.DrawImage(GetMark(), -5, 0, bmp.Width + 10, bmp.Height)
-                g.DrawImage(GetNonOpacityMark(), -7, bmp.Height - 1, bmp.Width + 10, -1)
+                g.DrawImage(GetNonOpacityMark(), -5, bmp.Height - 1, bmp.Width + 10, 1)
                 g.Dispose()
                 ' The label keeps this bitmap as its image, so it is not disposed here.
                 lbl_clinic_logo.Image = bmp
@@ -185,12 +185,16 @@ Partial Public Class FormHospCard
             End If
 
             Dim g As Graphics = Graphics.FromImage(bmp)
-            g.DrawImage(CType(cb.ConvertFrom(_frontCardImage), Image), 0, 0, bmp.Width, bmp.Height)
+            Dim src As Image = CType(cb.ConvertFrom(_frontCardImage), Image)
+            g.DrawImage(src, 0, 0, bmp.Width, bmp.Height)
             g.Dispose()
+            src.Dispose()
 
             ' The printed front background is this preview-sized copy. Its resolution is that of
             ' the panel, not of the loaded file.
+            If _frontImage IsNot Nothing Then _frontImage.Dispose()
             _frontImage = CType(bmp.Clone(), Image)
+            bmp.Dispose()
             If cbx_back_img_scale_down.Checked Then
                 pnl_preview_scaled.BackgroundImage = _frontImage
             Else
@@ -316,11 +320,15 @@ Partial Public Class FormHospCard
             Dim cb As ImageConverter = New ImageConverter()
             Dim bmp As Bitmap = New Bitmap(pnl_preview_back.Width, pnl_preview_back.Height)
             Dim g As Graphics = Graphics.FromImage(bmp)
-            g.DrawImage(CType(cb.ConvertFrom(_backCardImage), Image), 0, 0, bmp.Width, bmp.Height)
+            Dim src As Image = CType(cb.ConvertFrom(_backCardImage), Image)
+            g.DrawImage(src, 0, 0, bmp.Width, bmp.Height)
             g.Dispose()
+            src.Dispose()
             ' The back print uses this preview-sized copy, so it stays Nothing until a picture is
             ' loaded.
+            If _backImage IsNot Nothing Then _backImage.Dispose()
             _backImage = CType(bmp.Clone(), Image)
+            bmp.Dispose()
             pnl_preview_back.BackgroundImage = _backImage
         End If
     End Sub
@@ -476,6 +484,8 @@ Partial Public Class FormHospCard
         Dim fpreview As FormPrint = New FormPrint(layoutFILEPATH, c1Report)
         fpreview.StartPosition = FormStartPosition.CenterParent
         fpreview.ShowDialog(Me)
+        fpreview.Dispose()
+        c1Report.Dispose()
         ' Runs only after the modal print preview has closed.
         Me.Cursor = Cursors.Default
     End Sub
