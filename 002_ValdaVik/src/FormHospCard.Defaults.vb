@@ -82,7 +82,7 @@ Partial Public Class FormHospCard
         ' T_HOSP_CARD, keyed by hospital number and karte number.
         Dim strSQL As New StringBuilder
         strSQL.AppendLine("MERGE INTO T_HOSP_CARD AS CRT ")         '作成データが無い場合はインサートされる
-        strSQL.AppendLine(vbTab & "USING ( SELECT KARTE_NO AS ")
+        strSQL.AppendLine(vbTab & "USING ( SELECT @KARTE_NO AS ")
         strSQL.AppendLine(vbTab & vbTab & "CRT_KARTE_NO ")
         strSQL.AppendLine(vbTab & vbTab & ",HOSP_NO")
         strSQL.AppendLine(vbTab & vbTab & ",CLINIC_TELLNO")
@@ -106,9 +106,9 @@ Partial Public Class FormHospCard
         strSQL.AppendLine(vbTab & vbTab & ",DIRECTOR_CLINIC_NAME")
         strSQL.AppendLine(vbTab & "FROM T_HOSP)")
         ' This list renames the source columns by position, so it must keep the same count and
-        ' order as the SELECT list above. KARTE_NO becomes CRT_KARTE_NO and HOSP_NO becomes
-        ' CRT_HOSP_NO.
-        strSQL.AppendLine(vbTab & "AS CRT ( ")
+        ' order as the SELECT list above. The entered karte number becomes CRT_KARTE_NO and HOSP_NO
+        ' becomes CRT_HOSP_NO.
+        strSQL.AppendLine(vbTab & "AS SRC ( ")
         strSQL.AppendLine(vbTab & vbTab & "CRT_KARTE_NO")
         strSQL.AppendLine(vbTab & vbTab & ",CRT_HOSP_NO")
         strSQL.AppendLine(vbTab & vbTab & ",CLINIC_TELLNO")
@@ -165,7 +165,7 @@ Partial Public Class FormHospCard
         ' together.
         strSQL.AppendLine(vbTab & vbTab & "VALUES (")
         strSQL.AppendLine(vbTab & vbTab & vbTab & "CRT_KARTE_NO")
-        strSQL.AppendLine(vbTab & vbTab & vbTab & ",HOSP_NO")
+        strSQL.AppendLine(vbTab & vbTab & vbTab & ",CRT_HOSP_NO")
         strSQL.AppendLine(vbTab & vbTab & vbTab & ",CLINIC_TELLNO")
         strSQL.AppendLine(vbTab & vbTab & vbTab & ",CLINIC_BUSINESS_HOUR")
         strSQL.AppendLine(vbTab & vbTab & vbTab & ",CLINIC_HOLIDAY")
@@ -194,8 +194,8 @@ Partial Public Class FormHospCard
             Try
                 ConOpen(con)
                 Dim com As New SqlCommand(GetQueryString(strSQL), con)
-                ' These values fill the ON condition only. The inserted values come from the
-                ' T_HOSP row.
+                ' Both values fill the ON condition, and @KARTE_NO is also the inserted karte
+                ' number. The other inserted values come from the T_HOSP row.
                 com.Parameters.AddWithValue("@HOSP_NO", GetVal(cl_ConfData.DefaultHospNo))
                 com.Parameters.AddWithValue("@KARTE_NO", GetVal(tb_karte_no.Text, 0))
                 com.ExecuteNonQuery()
