@@ -65,7 +65,7 @@ Public Class FormKensaFormat
 
     Private Sub FormKensaFormat_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Call c1fg_format_Sort()
-        If c1fg_format.Rows.Count >= c1fg_format.Rows.Fixed Then
+        If c1fg_format.Rows.Count > c1fg_format.Rows.Fixed Then
             c1fg_format.Row = c1fg_format.Rows.Fixed
         Else
             c1fg_format.Row = -1
@@ -144,9 +144,9 @@ Public Class FormKensaFormat
 
         For Each dataRow As DataRow In dr
 
-            Dim KENSA_CRC_KEY As Integer = CInt(dataRow(K_KENSA_CRC_KEY))
+            Dim KENSA_CRC_KEY As Integer = If(IsDBNull(dataRow(K_KENSA_CRC_KEY)), -1, CInt(dataRow(K_KENSA_CRC_KEY)))
             Dim LOCAL_FORMAT_FLG As Boolean = CBool(dataRow(K_IS_LOCAL_FORMAT))
-            Dim KENSA_NAME As String = CStr(dataRow(K_KENSA_NAME))
+            Dim KENSA_NAME As String = If(IsDBNull(dataRow(K_KENSA_NAME)), EMPTY_STRING, CStr(dataRow(K_KENSA_NAME)))
             Dim INTERNAL_FORMAT_NUM As Integer = CInt(dataRow(K_INTERNAL_FORMAT_NUM))
 
             ' Values are added in the grid's column order as set by its ColumnInfo.
@@ -389,6 +389,7 @@ Public Class FormKensaFormat
                     '更新あり
                     _editable = True
                 End If
+                frm.Dispose()
 
         End Select
     End Sub
@@ -418,6 +419,7 @@ Public Class FormKensaFormat
                 _editable = True
 
             End If
+            frm.Dispose()
 
         End If
 
@@ -449,6 +451,7 @@ Public Class FormKensaFormat
                 '更新あり
                 _editable = True
             End If
+            frm.Dispose()
             Exit Sub
         End If
 
@@ -461,6 +464,7 @@ Public Class FormKensaFormat
                 '更新あり
                 _editable = True
             End If
+            frm.Dispose()
             Exit Sub
         End If
 
@@ -472,6 +476,7 @@ Public Class FormKensaFormat
                 '更新あり
                 _editable = True
             End If
+            frm.Dispose()
         End If
 
     End Sub
