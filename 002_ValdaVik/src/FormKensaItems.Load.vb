@@ -205,7 +205,7 @@ Partial Public Class FormKensaItems
             Dim s As Object() = {"", display_no, kensa_group_name, kensa_item_name, unit, display_digit, typical_user2, typical_user3, typical_user4, item_code}
             Me.c1fg_kensa_items.AddItem(s)
         Next
-        If Me.c1fg_kensa_items.Rows.Count >= Me.c1fg_kensa_items.Rows.Fixed Then
+        If Me.c1fg_kensa_items.Rows.Count > Me.c1fg_kensa_items.Rows.Fixed Then
             ' Selecting the first data row after a rebuild raises SelChange, which fills the
             ' reference range panel.
             Me.c1fg_kensa_items.Row = Me.c1fg_kensa_items.Rows.Fixed
