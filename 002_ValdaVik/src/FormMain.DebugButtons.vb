@@ -13,7 +13,7 @@ Partial Public Class FormMain
     ''' 測定機関データ初期化処理
     ''' </summary>
     Private Sub InitializeInstitutionData(sender As Object, e As EventArgs) Handles Button3.Click
-        ' Any exception ends here with no message, so the completion dialog appears only after
+        ' Any exception ends here and its message is shown, so the completion dialog appears only after
         ' both blocks succeed.
         Try
             Dim con As SqlConnection
@@ -104,6 +104,7 @@ Partial Public Class FormMain
             MessageBox.Show(ManualString.COMPLETE_CLEAR, ManualString.COMPLETE_CLEAR_MSG, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -315,6 +316,7 @@ Partial Public Class FormMain
             MessageBox.Show(ManualString.COMPLETE_INIT_MSG)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -347,6 +349,7 @@ Partial Public Class FormMain
                 End If
             End Try
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
