@@ -23,15 +23,17 @@ Partial Public Class FormNumberDisplay
         Dim portNum As String = tbx_UDP_port_no.Text
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim p As New Process
+            Using p As New Process
             p.StartInfo.FileName = utilPath
             p.StartInfo.Arguments = String.Concat({ap.bes(), My.Computer.Name, ap.fmr(), If(useUdp, ap.bhs, ap.bhr), ap.fmr(), portNum, ap.bes()})
             p.Start()
             ' Blocks the form until the utility exits. Finally restores the cursor even when Start
             ' fails.
             p.WaitForExit()
+            End Using
         Catch ex As Exception
             'Process() 失敗
+            MessageBox.Show(ex.Message, ap.exy(), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return
         Finally
             Me.Cursor = Cursors.Default
