@@ -407,6 +407,9 @@ Public Class FormPetCommon
         CommonModule.EraseNotice()
 
         With c1fg_dietary
+            If .Row < .Rows.Fixed Then
+                Return
+            End If
             Dim DataId As Integer = CInt(.Item(.Row, Common.CMN_DATAID))
             ' The filter is built from an Integer, so it is a plain numeric compare. (0) assumes
             ' the grid row's id is still in the table.
