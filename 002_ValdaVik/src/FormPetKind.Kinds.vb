@@ -265,7 +265,7 @@ Partial Public Class FormPetKind
             Dim pet_iki As String = CStr(c1fg_kind(c1fg_kind.Row, Common.C_GRD_PET_KINDNAME))
             ' The lines after this re-read dtBreed for the new breed, so they rely on the dialog
             ' adding its row to this same table.
-            Dim dialog As DialogPetBreedAddEdit = New DialogPetBreedAddEdit(dtBreed, iki, pet_iki, Nothing)
+            Using dialog As DialogPetBreedAddEdit = New DialogPetBreedAddEdit(dtBreed, iki, pet_iki, Nothing)
             If DialogResult.OK = dialog.ShowDialog(Me) Then
 
                 ShowNotice(MessageTitle.SuccessRegist, Me)
@@ -283,6 +283,7 @@ Partial Public Class FormPetKind
                 ' Marks the form as edited, so Cancel will ask for confirmation before closing.
                 Me.fSetData = True
             End If
+            End Using
 
         End With
     End Sub
