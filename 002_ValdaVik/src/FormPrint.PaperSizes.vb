@@ -93,7 +93,7 @@ Partial Public Class FormPrint
         End If
 
         '対象となる規格の用紙がプリンタで設定されていない場合
-        If isPrinterHavePaperSize = False AndAlso Not (pKind = System.Drawing.Printing.PaperKind.B6JisRotated And IsPaperB6()) Then
+        If isPrinterHavePaperSize = False AndAlso Not (pKind = System.Drawing.Printing.PaperKind.B6JisRotated AndAlso IsPaperB6()) Then
             lbl_msg_generalsetting.Text = String.Concat(CStr(W.ap.die()), printerPaperName, CStr(W.ap.dif()))
             lbl_msg_papersize.Text = CStr(W.ap.dig())
             '対象となる規格の用紙をデフォルト（A4）に
@@ -101,6 +101,10 @@ Partial Public Class FormPrint
             ' The label is left showing the warning and the size text is not written for the A4
             ' fallback.
             Exit Sub
+        End If
+
+        If pKind = System.Drawing.Printing.PaperKind.Custom OrElse isPrinterHavePaperSize = False Then
+            pSize = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize
         End If
 
         '寸法(1/100インチ)
@@ -597,13 +601,15 @@ Partial Public Class FormPrint
         '初期表示していない情報を表示する処理
         setPaperInfo()          ' 用紙の状態表示
 
-        ' A new PrinterSettings starts on the system default printer; only these five page
-        ' settings are carried over from m_printdoc.
+        ' A new PrinterSettings is given m_printdoc's printer; only these five page
+        ' settings are carried over: four from its printer settings, the margins from the
+        ' document.
         Dim pTokens As System.Drawing.Printing.PrinterSettings = New System.Drawing.Printing.PrinterSettings
-        pTokens.DefaultPageSettings.PaperSize = m_printdoc.DefaultPageSettings.PaperSize
-        pTokens.DefaultPageSettings.Landscape = m_printdoc.DefaultPageSettings.Landscape
-        pTokens.DefaultPageSettings.PaperSource = m_printdoc.DefaultPageSettings.PaperSource
-        pTokens.DefaultPageSettings.Color = m_printdoc.DefaultPageSettings.Color
+        pTokens.PrinterName = m_printdoc.PrinterSettings.PrinterName
+        pTokens.DefaultPageSettings.PaperSize = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize
+        pTokens.DefaultPageSettings.Landscape = m_printdoc.PrinterSettings.DefaultPageSettings.Landscape
+        pTokens.DefaultPageSettings.PaperSource = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSource
+        pTokens.DefaultPageSettings.Color = m_printdoc.PrinterSettings.DefaultPageSettings.Color
         pTokens.DefaultPageSettings.Margins = m_printdoc.DefaultPageSettings.Margins
         m_printdoc.PrinterSettings = pTokens
     End Sub
