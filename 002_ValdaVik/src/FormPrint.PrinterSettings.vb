@@ -190,6 +190,8 @@ Partial Public Class FormPrint
             Me.Close()
 
         Catch ex As Exception
+            lbl_msg.Visible = False
+            Timer1.Enabled = False
             '印刷失敗時、メッセージダイアログ表示
             Me.Cursor = Cursors.Arrow
             MessageBox.Show(M_PreviewError, M_DefaultTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
