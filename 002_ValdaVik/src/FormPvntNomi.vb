@@ -14,10 +14,13 @@ Public Class FormPvntNomi
 
         '類別名を取得
         Using kindAdapter As New SqlDataAdapter(W.ap.bcw() & W.ClsConst.MST_PET_KIND, W.ClsConst.CONN_STR_1)
-            ' If loading fails, the table is left empty and no error is shown.
+            ' If loading fails, the error is shown and the screen is closed.
             Try
                 Call kindAdapter.Fill(dtKind)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
+                Exit Sub
             End Try
         End Using
 
@@ -26,6 +29,9 @@ Public Class FormPvntNomi
             Try
                 Call nomiAdapter.Fill(dtNomi)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
+                Exit Sub
             End Try
         End Using
 
@@ -297,6 +303,8 @@ Public Class FormPvntNomi
                 stripe = stripe * -1
             End If
         Next
+
+        isEdited = True
 
     End Sub
 
