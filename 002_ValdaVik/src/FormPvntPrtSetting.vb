@@ -11,14 +11,15 @@ Public Class FormPvntPrtSetting
         ' latest dialog.
         MainForm.EraseNotice()
 
-        Dim f As New DialogPvntPrtStyle
-        If f.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ' Print style saves affect both the setting and position templates, so both are
-            ' rebuilt before the notice.
-            MainForm.buildBunshoXmls(bunsho.MST_PRT_SETTING)
-            MainForm.buildBunshoXmls(bunsho.MST_PRT_POS)
-            MainForm.ShowNotice(My.Resources.gjs, Me)
-        End If
+        Using f As New DialogPvntPrtStyle
+            If f.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                ' Print style saves affect both the setting and position templates, so both are
+                ' rebuilt before the notice.
+                MainForm.buildBunshoXmls(bunsho.MST_PRT_SETTING)
+                MainForm.buildBunshoXmls(bunsho.MST_PRT_POS)
+                MainForm.ShowNotice(My.Resources.gjs, Me)
+            End If
+        End Using
 
     End Sub
 
@@ -26,9 +27,11 @@ Public Class FormPvntPrtSetting
 
         MainForm.EraseNotice()
 
-        If (New DialogPvntPrtFilaKensaCo).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            MainForm.ShowNotice(My.Resources.gjr, Me)
-        End If
+        Using dlg As New DialogPvntPrtFilaKensaCo
+            If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                MainForm.ShowNotice(My.Resources.gjr, Me)
+            End If
+        End Using
 
     End Sub
 
@@ -46,6 +49,7 @@ Public Class FormPvntPrtSetting
                 End If
             End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The form is shown again on every path, even if the dialog throws.
             Me.Visible = True
