@@ -9,11 +9,12 @@ Public Class FormReserve
     End Sub
 
     Private Sub btn_reserve_label_Click(sender As Object, e As EventArgs) Handles btn_reserve_label.Click
-        Dim frm As New DialogReserveLabel
-        ' Only OK shows a notice; cancelling the dialog shows nothing.
-        If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ShowNotice(Labels.DialogReserve.RESERVE_LABEL_ADDED, Me)
-        End If
+        Using frm As New DialogReserveLabel
+            ' Only OK shows a notice; cancelling the dialog shows nothing.
+            If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                ShowNotice(Labels.DialogReserve.RESERVE_LABEL_ADDED, Me)
+            End If
+        End Using
     End Sub
 
     Private Sub btn_reserve_dates_Click(sender As Object, e As EventArgs) Handles btn_reserve_dates.Click
