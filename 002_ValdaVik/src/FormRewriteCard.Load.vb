@@ -32,8 +32,7 @@ Partial Public Class FormRewriteCard
         ' table is read again.
         If CInt(dt_co.Rows(0).Item(sqls.name_list.label_kind)) = 1 Then
 
-            ' Any failure in this block is ignored. If it happens after dt_co is replaced, dt_co
-            ' stays as the new empty table.
+            ' Any failure in this block is reported and Init stops.
             Try
 
                 'デフォルトコーナーを登録する
@@ -53,6 +52,8 @@ Partial Public Class FormRewriteCard
                 sqlAdapt2.Dispose()
 
             Catch ex As Exception
+                MessageBox.Show(msg.body.update_failed, msg.capt.error_msg, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
             End Try
 
         End If
@@ -113,7 +114,7 @@ Partial Public Class FormRewriteCard
 
         'コーナー名称
         print_info = CStr(dr.Item(sqls.name_list.print_info))
-        cbbx_print_type.SelectedText = DecideSelectedText(print_info)
+        cbbx_print_type.SelectedIndex = cbbx_print_type.FindStringExact(DecideSelectedText(print_info))
 
         'フルネーム印刷
         cbx_fullname.Checked = CBool(dr.Item(sqls.name_list.fullname))
@@ -152,6 +153,8 @@ Partial Public Class FormRewriteCard
         updown_erase_density_roiko.Value = CInt(dr.Item(sqls.name_list.erase_density_r))
 
         'ラジオボタンイベント
+        RemoveHandler rbtn_absv31.CheckedChanged, AddressOf Me_rbtn_absv31_CheckedChanged
+        RemoveHandler rbtn_repf100.CheckedChanged, AddressOf Me_rbtn_repf100_CheckedChanged
         AddHandler rbtn_absv31.CheckedChanged, AddressOf Me_rbtn_absv31_CheckedChanged
         AddHandler rbtn_repf100.CheckedChanged, AddressOf Me_rbtn_repf100_CheckedChanged
 
