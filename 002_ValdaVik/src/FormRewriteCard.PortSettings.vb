@@ -29,8 +29,8 @@ Partial Public Class FormRewriteCard
             ' REP-F100 any value is accepted.
             If CheckModelPortNoValid(selectedPortNo) Then
                 PortNo = selectedPortNo
-                SetLblPortNo(PortNo)
                 Me.lbl_port_no_warn.Visible = False
+                SetLblPortNo(PortNo)
             End If
         End If
     End Sub
@@ -256,7 +256,7 @@ Partial Public Class FormRewriteCard
             Next
 
             ' WaitForExit blocks the UI thread until the print program exits. Any exception is
-            ' swallowed, and Finally restores the label and cursor either way.
+            ' shown to the user, and Finally restores the label and cursor either way.
             Using form As Process = New Process()
                 With form
                     .StartInfo.FileName = MakeString(RoikoProgDir, REG_ROIKO_PROG)
@@ -288,6 +288,7 @@ Partial Public Class FormRewriteCard
             End Using
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, msgTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             Me.lbl_info.Text = ""
             Cursor = Cursors.Default
@@ -296,6 +297,10 @@ Partial Public Class FormRewriteCard
     End Sub
 
     Private Sub btn_prt_test_white_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_prt_test_white.Click
+        If PortNo = "" Then
+            MessageBox.Show(msg.body.no_port_selected, msg.capt.warning, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         Cursor = Cursors.WaitCursor
         lbl_info.Text = rewritePortTestPrintingMsg
         lbl_info.Refresh()
