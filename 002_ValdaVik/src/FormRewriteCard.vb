@@ -5,9 +5,12 @@ Partial Public Class FormRewriteCard
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Only the base form's Dispose is called here. The components container is not disposed in
-        ' this override.
-        MyBase.Dispose(disposing)
+        ' The components container is disposed here, then the base form's Dispose is called.
+        Try
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
     End Sub
 
     'Windows フォーム デザイナーで必要です。
