@@ -164,6 +164,7 @@ End Class
                 ' All four statements share one transaction. Items are cleared before categories
                 ' and inserted after them, and any failure leaves both tables as they were.
                 cmd.Transaction = con.BeginTransaction()
+                Dim committed As Boolean = False
                 Try
                     cmd.CommandText = "" & MST_RYOKIN & ""
                     cmd.ExecuteNonQuery()
@@ -181,21 +182,24 @@ End Class
                         Return
                     End If
                     cmd.Transaction.Commit()
+                    committed = True
                     ' These history saves run after Commit, so they are not part of the
                     ' transaction.
                     ShowNotice("", Me.Owner)
                     SaveOldNameHistory(_is_insert_old_data)
                     SaveOldRyokinHistory(_is_insert_old_data)
                 Catch ex As Exception
-                    cmd.Transaction.Rollback()
+                    If Not committed Then cmd.Transaction.Rollback()
                     MsgBox(ex.Message)
-                    con.Close()
-                    Return
+                    If Not committed Then
+                        con.Close()
+                        Return
+                    End If
                 End Try
                 con.Close()
             End Using
-            ' Temporary data is removed only after a successful commit; every failure path returns
-            ' before this.
+            ' Temporary data is removed only after a successful commit; every failure before the
+            ' commit returns before this.
             Call Me.DeleteTmpData()
             _return_value = Result.OK
             Me.Close()
