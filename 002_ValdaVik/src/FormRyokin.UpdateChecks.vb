@@ -137,6 +137,9 @@ Partial Public Class FormRyokin
             End If
 
             Dim intCount As Integer = CheckMitekiSpec()
+            If intCount < 0 Then
+                Return False
+            End If
             If intCount > 0 Then
                 Dim dlg As New DialogRyokinUpdateCheck(DialogRyokinUpdateCheck.MsgType.PendSpec, intCount)
                 If dlg.ShowDialog(Me) = DialogResult.OK Then
@@ -248,6 +251,8 @@ Partial Public Class FormRyokin
                 End Using
             End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message, CAPTION_UPDATE, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            CheckMitekiSpec = -1
         End Try
 
     End Function
