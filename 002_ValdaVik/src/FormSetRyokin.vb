@@ -328,9 +328,10 @@ Public Class FormSetRyokin
             Try
                 da.Fill(tb_specset_data)
             Catch ex As Exception
-                ' A failed detail load is only reported and the form opens with whatever was
-                ' filled; a failed set load is not caught here.
+                ' A failed detail load is reported and confirm is disabled, so the stored rows
+                ' are not replaced; a failed set load is not caught here.
                 MessageBox.Show(ex.Message)
+                btn_ok.Enabled = False
             End Try
         End Using
 
