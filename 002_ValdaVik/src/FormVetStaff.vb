@@ -7,7 +7,7 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class FormVetStaff
     ''' <summary>
-    ''' Set by add, edit and delete, and used only to decide whether Cancel asks for confirmation.
+    ''' Set by add, edit, delete and drag reorder, and used only to decide whether Cancel asks for confirmation.
     ''' </summary>
     Dim isChanged As Boolean = False
 
@@ -295,6 +295,8 @@ Public Class FormVetStaff
                 End Select
             Next
         End With
+        'DB更新フラグを更新
+        isChanged = True
     End Sub
 
 #End Region
@@ -403,7 +405,7 @@ Public Class FormVetStaff
 
         With c1fg_staff
             If .Row < .Rows.Fixed Then
-                MessageBox.Show(My.Resources.Resource.notice_EditRow1, My.Resources.Resource.notice_EditRow2, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(My.Resources.Resource.notice_DeleteRow1, My.Resources.Resource.notice_DeleteRow2, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             Else
                 Dim answer As DialogResult = MessageBox.Show( _
@@ -483,6 +485,8 @@ Public Class FormVetStaff
                 End Select
             Next
         End With
+        'DB更新フラグを更新
+        isChanged = True
     End Sub
 
 #End Region
