@@ -1008,7 +1008,7 @@ Namespace Global.W
             End If
 
             '最後のバイトが全角文字の1バイト目であった場合
-            If IsSplitZenkaku(sjis(byte_pos - 1)) Then
+            If IsCutInsideZenkaku(sjis, byte_pos) Then
                 ' The cut would leave half of a double-byte character, so one byte less is kept.
                 ' Example: "aあ" is 3 bytes, and byte_pos 2 ends on the lead byte of あ, so the
                 ' result is "a".
@@ -1026,6 +1026,18 @@ Namespace Global.W
 
         End Function
 
+        Private Shared Function IsCutInsideZenkaku(sjis() As Byte, byte_pos As Integer) As Boolean
+            Dim i As Integer = 0
+            Do While i < byte_pos - 1
+                If IsSplitZenkaku(sjis(i)) Then
+                    i += 2
+                Else
+                    i += 1
+                End If
+            Loop
+            Return i = byte_pos - 1 AndAlso IsSplitZenkaku(sjis(i))
+        End Function
+
         ''' <summary>
         ''' 全角文字の1バイト目であることを検証する関数
         ''' </summary>
@@ -1033,10 +1045,10 @@ Namespace Global.W
         ''' <returns>全角であればTrue</returns>
         Public Shared Function IsSplitZenkaku(b As Byte) As Boolean
 
-            ' VB's And binds tighter than Or, so this reads as 129..159 or 225..251. These are the
+            ' VB's And binds tighter than Or, so this reads as 129..159 or 224..251. These are the
             ' lead-byte ranges tested; trail bytes are not examined.
-            If Chr(b) >= Chr(129) And Chr(b) <= Chr(159) Or _
-               Chr(b) > Chr(224) And Chr(b) < Chr(252) Then
+            If b >= 129 And b <= 159 Or _
+               b >= 224 And b < 252 Then
 
                 Return True
 
@@ -1320,10 +1332,8 @@ Namespace Global.W
             Dim temp_meta As Image = Nothing
 
             Try
-                Dim fs As New System.IO.FileStream(filepath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Dim fs As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(filepath))
                 temp_meta = Image.FromStream(fs)
-
-                fs.Close()
 
             Catch ex As Exception
                 'ダイアログなし
