@@ -273,7 +273,7 @@ Public Class DialogEtcOption
             Dim arrIPconfig() As String = Split(ipstr.Substring(paramStartIndex + appName.Length), vbCrLf)
             For Each ip_line In arrIPconfig
                 ip_line = ip_line.Trim
-                If ip_line.StartsWith(INI_TAG_TITLE_COMMENT) Then
+                If ip_line.StartsWith(INI_TAG_TITLE_COMMENT) OrElse ip_line.StartsWith(INI_TAG_TITLE_SECTION_BEGIN) Then
                     '行頭が[;]の場合は以降を結果へ含めず
                     Exit For
                 ElseIf Not ip_line = "" AndAlso Not ip_line.StartsWith(INI_TAG_TITLE_SECTION_BEGIN) Then
@@ -362,7 +362,7 @@ Public Class DialogEtcOption
             Dim arrIPconfig() As String = Split(ipstr.Substring(paramStartIndex + appName.Length), vbCrLf)
             For Each ip_line In arrIPconfig
                 ip_line = ip_line.Trim
-                If ip_line.StartsWith(INI_TAG_TITLE_COMMENT) Then
+                If ip_line.StartsWith(INI_TAG_TITLE_COMMENT) OrElse ip_line.StartsWith(INI_TAG_TITLE_SECTION_BEGIN) Then
                     '行頭が[;]の場合は以降を結果へ含めず
                     Exit For
                 ElseIf Not ip_line = "" AndAlso Not ip_line.StartsWith(INI_TAG_TITLE_SECTION_BEGIN) Then
