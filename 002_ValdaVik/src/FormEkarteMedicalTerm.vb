@@ -256,6 +256,7 @@ Public Class FormEkarteMedicalTerm
             c1fg_cate_mid.Focus()
             isChanged = True
         End If
+        dg.Dispose()
     End Sub
 
 
@@ -283,6 +284,7 @@ Public Class FormEkarteMedicalTerm
             c1fg_cate_mid.Focus()
             isChanged = True
         End If
+        dg.Dispose()
     End Sub
 
     'ドラッグ並び替え後処理
@@ -495,6 +497,7 @@ Public Class FormEkarteMedicalTerm
             c1fg_med_term.Focus()
             isChanged = True
         End If
+        dg.Dispose()
     End Sub
 
     Private Sub ButtonEdit_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
@@ -549,6 +552,7 @@ Public Class FormEkarteMedicalTerm
             c1fg_med_term.Focus()
             isChanged = True
         End If
+        dg.Dispose()
     End Sub
 
 
