@@ -315,6 +315,34 @@ Public Class GeneralMasterTests
         Assert.Equal("肺門|心陰影", names)
     End Sub
 
+    ''' <summary>Editing a large group refuses a name another large group of its category holds.</summary>
+    <Fact>
+    Public Sub ImgCategory_EditsALargeGroupRefusingATakenName()
+        Sql("DELETE FROM MST_IMG_CATEGORY; DELETE FROM MST_IMG_LARGE_GRP; DELETE FROM MST_IMG_SMALL_GRP; DELETE FROM MST_IMG_OTHER_GRP")
+        Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1)")
+        Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0), (2, 1, N'腹部', 2, 0)")
+        Dim names As String = Nothing
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            Dim typed As New Queue(Of String)({"腹部", "頭部"})
+            d.On(Of ValdaVik.FormImgCategory)(Sub(f)
+                                                   Press(f, "btn_large_grp_edit")
+                                                   names = String.Join("|", Box(Of DataTable)(f, "dt_large_grp").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("img_large_grp"))))
+                                                   f.Close()
+                                               End Sub)
+            d.On(Of ValdaVik.DialogImgLargeGrpAddEdit)(Sub(a)
+                                                            Do While typed.Count > 0 AndAlso a.DialogResult = DialogResult.None
+                                                                Box(Of TextBox)(a, "tbx_large_grp").Text = typed.Dequeue()
+                                                                Press(a, "btn_ok")
+                                                            Loop
+                                                        End Sub)
+            d.Answers.Enqueue(DialogResult.OK)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_Etc2_Click")
+            Assert.Equal({"MessageBoxForm|登録エラー|「腹部」は既に登録されています。"}, d.Messages.Take(1))
+        End Using
+        Assert.Equal("頭部|腹部", names)
+    End Sub
+
     <Fact>
     Public Sub Taboo_AddsASet_RefusesATakenNumber_SaveStopsAtItsHiddenInsert()
         Sql("DELETE FROM MST_TABOO")
