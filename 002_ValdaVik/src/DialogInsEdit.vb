@@ -60,7 +60,7 @@ Public Class DialogInsEdit
         'TBX
         '共通
         tbx_clinic_code.Text = CStr(dr("code"))
-        ' Unlike subject, body and sig, the code, attending, url and addr columns have no DBNull
+        ' Unlike addr, subject, body and sig, the code, attending and url columns have no DBNull
         ' check. A null there makes CStr throw.
         tbx_clinic_attending.Text = CStr(dr("attending"))
 
@@ -71,7 +71,7 @@ Public Class DialogInsEdit
 
         'Mail
         '(送信は不要、編集のみ)
-        tbx_email_addr.Text = CStr(dr("addr"))
+        tbx_email_addr.Text = If(IsDBNull(dr("addr")), "", CStr(dr("addr")))
         tbx_email_subject.Text = If(IsDBNull(dr("subject")), "", CStr(dr("subject")))
         tbx_email_body.Text = If(IsDBNull(dr("body")), "", CStr(dr("body")))
         cbx_sig.Checked = If(IsDBNull(dr("sig")), False, CBool(dr("sig")))
