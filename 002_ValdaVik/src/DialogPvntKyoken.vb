@@ -36,7 +36,8 @@ Public Class DialogPvntKyoken
         Try
             adap_hc.Fill(mdt_hc_data)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            btn_ok.Enabled = False
         Finally
             If adap_hc IsNot Nothing Then
                 adap_hc.Dispose()
