@@ -318,7 +318,7 @@ Public Class PreventionMasterTests
     Public Sub Rabies_PostponeManufacturers_StopAtHiddenText_ManufacturerAddOpens()
         Dim rows As Integer = -1
         Dim met As String()
-        ' The manufacturers' list is hidden text, so it is empty; its add dialog comes up with its captions.
+        ' The manufacturers' list is hidden text: its load error is shown and the list is empty; its add dialog comes up with its captions.
         Dim shown As String = Nothing
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_manufacturer", GetType(DialogPvntKyokenManufacturer),
                   Sub(f)
@@ -330,7 +330,7 @@ Public Class PreventionMasterTests
                       Press(f, "btn_add_item")
                   End Sub)
         CheckErrors()
-        Assert.Empty(met)
+        Assert.Contains("CommandText", Assert.Single(met))
         Assert.Equal(0, rows)
         Assert.Equal("DialogPvntKyokenManufacturerAddEdit|製造元の新規|製造元|登録|キャンセル", shown)
         met = Run("btn_YoyakuShochi5_Click", GetType(FormPvntKyoken), "btn_postpone_reason", GetType(DialogPvntKyokenPostpone))
