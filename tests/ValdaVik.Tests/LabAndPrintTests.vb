@@ -123,6 +123,27 @@ Public Class LabAndPrintTests
     End Sub
 
     <Fact>
+    Public Sub KensaUser_ShowsAndSavesEachSlotUnderItsOwnNumber_WhateverTheStoredRowOrder()
+        Sql("DELETE FROM MST_BLOOD_EXAM_USER")
+        For Each i In {4, 3, 2, 1}
+            Sql("INSERT INTO MST_BLOOD_EXAM_USER (no, name1, kind1, is_use) VALUES (@p0, @p1, @p2, @p3)", i, "user" & i, "", If(i = 1, 1, 0))
+        Next
+        Dim shown As String = Nothing
+        Using typical As New ValdaVik.FormBloodExamTypical, driver As New ScreenDriver(20)
+            driver.Answers.Enqueue(DialogResult.Yes)
+            driver.On(Of ValdaVik.DialogKensaUser)(Sub(f)
+                                             shown = Member(Of TextBox)(f, "tbx_name1").Text & "/" & Member(Of TextBox)(f, "tbx_name4").Enabled.ToString()
+                                             Member(Of Button)(f, "btn_ok").PerformClick()
+                                         End Sub)
+            CallWith(typical, "btn_user_Click", typical, EventArgs.Empty)
+            Assert.Empty(driver.Errors)
+            CloseNotices()
+        End Using
+        Assert.Equal("user1/False", shown)
+        Assert.Equal({"1|user1|True", "2|user2|False", "3|user3|False", "4|user4|False"}, RowTexts("SELECT no, name1, is_use FROM MST_BLOOD_EXAM_USER ORDER BY no"))
+    End Sub
+
+    <Fact>
     Public Sub KensaItems_ListsTheItemsAndRanges_AddStopsAtTheEditorsHiddenCategories()
         Sql("DELETE FROM MST_BLOOD_EXAM_USER; DELETE FROM MST_BLOOD_EXAM_ITEM")
         For i = 1 To 4
