@@ -8,7 +8,7 @@ Public Class DialogPvntPrtAntibodyTestCo
     ''' </summary>
     Private da_abt_lists As New DataTable
     ''' <summary>
-    ''' Set by add, edit and delete.
+    ''' Set by add, edit, delete and a row drag.
     ''' </summary>
     Private data_modified_without_save As Boolean = False
 
@@ -195,6 +195,7 @@ Public Class DialogPvntPrtAntibodyTestCo
             Dim dr As DataRow = da_abt_lists.Select(abt_nr_index & " = " & CStr(row_index_before))(0)  ' will only yield one row
             dr(abt_nr_index) = 1 + i - c1fg.Rows.Fixed
         Next
+        data_modified_without_save = True
     End Sub
 
     Private Sub c1fg_abt_co_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles c1fg_abt_co.DoubleClick
