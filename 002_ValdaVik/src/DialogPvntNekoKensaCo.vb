@@ -156,6 +156,7 @@ Public Class DialogPvntNekoKensaCo
             Dim dr() As DataRow = Me.dt.Select(seq_cn + ap._is_equal + CStr(org_seq))
             dr(0)(seq_cn) = 1 + i - c1fg.Rows.Fixed
         Next
+        is_edit_mode_ = True
     End Sub
 
     Private Sub c1fg_neko_kensa_co_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c1fg_neko_kensa_co.DoubleClick
