@@ -130,8 +130,8 @@ Partial Public Class DialogPvntVaccine
 
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
         EraseNotice()
-        ' Only add, edit, delete and the use checkbox set this. With it False, Cancel closes
-        ' without asking.
+        ' Only add, edit, delete, a row drag and the use checkbox set this. With it False,
+        ' Cancel closes without asking.
         If isChange Then
             Dim cdialog As DialogResult = MessageBox.Show(CNS_MSGBOX_MST_CANCEL_EDIT, _
                                                           CNS_MSGBOX_TXT_CONFIRM, _
@@ -447,6 +447,8 @@ Partial Public Class DialogPvntVaccine
                 visX = visX * -1
             End If
         Next
+
+        isChange = True
     End Sub
 
     Private Sub c1fg_vac_OwnerDrawCell(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.OwnerDrawCellEventArgs) Handles c1fg_vac.OwnerDrawCell
