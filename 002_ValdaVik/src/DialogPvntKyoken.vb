@@ -93,7 +93,7 @@ Public Class DialogPvntKyoken
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
         '現在表示されているお知らせメッセージの削除
         ALTALIO7系共通関数.EraseNotice()
-        ' Confirmation is asked only when add, edit or delete has changed something.
+        ' Confirmation is asked only when add, edit, delete or a row drag has changed something.
         If mf_changeing Then
             If MessageBox.Show(MSG_0060, MSG_203, _
                    MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) <> System.Windows.Forms.DialogResult.Yes Then
@@ -274,6 +274,7 @@ Public Class DialogPvntKyoken
             ' -2, -1 and -3 become 1, 2 and 3.
             mdt_hc_data.Select(COL_ID_REF + "=" + CStr(target_id))(0)(COL_ID_REF) = 1 + i - c1fg_hc.Rows.Fixed
         Next
+        mf_changeing = True
 
     End Sub
 #End Region
