@@ -102,7 +102,7 @@ Public Class DialogPvntKyokenManufacturer
 
     Private Sub btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancel.Click
         W.CommonModule.EraseNotice()
-        ' The confirmation shows only when an add, edit or delete has set modified.
+        ' The confirmation shows only when an add, edit, delete or row drag has set modified.
         If modified Then
             If MessageBox.Show(ap.Ο, ap.bci, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
@@ -241,6 +241,7 @@ Public Class DialogPvntKyokenManufacturer
             dt.Select(ap.bny & recNo)(0).Item(ap.bnr) = pNo
             pNo += 1
         Next
+        modified = True
         Dim row As Integer = c1fg.Row
         displayData()
         c1fg.Row = row
