@@ -322,6 +322,7 @@ Public Class DialogPvntKyokenPostpone
             row_data(W.ap.bcl()) = wk
             wk = wk + 1
         Next i
+        is_modify = True
 
         Dim selected_row As Integer = c1fg.Row
         ' The reload rebuilds the grid from dt, sorted by the renumbered column, so the grid and
