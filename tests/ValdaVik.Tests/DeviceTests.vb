@@ -95,8 +95,8 @@ Public Class DeviceTests
         Assert.True(shownUnused)
         Assert.Equal("未選択", port)
         Assert.Equal({DialogResult.None, DialogResult.OK}, results.ToArray())
-        ' The screen added its drawer-type column; with no port chosen the note keeps the flag value.
-        Assert.Equal({"1|1|1"}, RowTexts("SELECT f_marval, f_note, codename FROM TBL_MASTER WHERE f_marbnum = 4"))
+        ' The screen added its drawer-type column; with no port chosen the note stays empty.
+        Assert.Equal({"1||1"}, RowTexts("SELECT f_marval, f_note, codename FROM TBL_MASTER WHERE f_marbnum = 4"))
     End Sub
 
     ''' <summary>A designer control (WithEvents: a property) or field by name.</summary>
