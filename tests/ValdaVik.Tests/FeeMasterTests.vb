@@ -128,6 +128,31 @@ Public Class FeeMasterTests
     End Sub
 
     <Fact>
+    Public Sub SpecDiagnosis_AnicomNames_DeleteCategoryDeletesItsNames()
+        Sql("DELETE FROM MST_DIAG_CAT_ANICOM; DELETE FROM MST_DIAG_NAME_ANICOM")
+        Sql("INSERT INTO MST_DIAG_CAT_ANICOM (category_no, category_name, sort_no, anicom_category_no) VALUES (1, 'Skin', 1, 2), (2, 'Eye', 2, NULL)")
+        Sql("INSERT INTO MST_DIAG_NAME_ANICOM (code, category_no, disp_name, sort_no) VALUES (10, 1, 'Dermatitis', 1), (20, 2, 'Cataract', 1)")
+        Using form As New FormSpecDiagnosis, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecDiagnosis)(
+                Sub(f)
+                    WhenShown(Of DialogSpecDiagList)(
+                        Sub(d)
+                            Dim categories = Member(Of C1FlexGrid)(d, "c1fg_diag_category")
+                            categories.Row = categories.Rows.Fixed
+                            Press(d, "btn_delete_category")
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_anicom")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Assert.Equal({"Eye"}, Column("SELECT category_name FROM MST_DIAG_CAT_ANICOM"))
+        Assert.Equal({"Cataract"}, Column("SELECT disp_name FROM MST_DIAG_NAME_ANICOM"))
+    End Sub
+
+    <Fact>
     Public Sub SpecEtc_ByAttending_SavesTheChoice()
         Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
         Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, spec_accnt_new1) VALUES (1, 0)")
