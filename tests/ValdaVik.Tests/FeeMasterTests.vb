@@ -153,6 +153,32 @@ Public Class FeeMasterTests
     End Sub
 
     <Fact>
+    Public Sub SpecEtc_CreditCards_AddTheFirstCard()
+        Sql("DELETE FROM MST_SPEC_ACCNT_SETTING; DELETE FROM MST_CREDITCARD")
+        Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, use_creditcard_info) VALUES (1, 0)")
+        Using form As New FormSpecEtc, boxes As New MessageBoxAnswerer
+            WhenShown(Of FormSpecEtc)(
+                Sub(f)
+                    WhenShown(Of DialogSpecEtcCreditCard)(
+                        Sub(d)
+                            WhenShown(Of DialogSpecEtcCreditCardAddEdit)(
+                                Sub(a)
+                                    Member(Of TextBox)(a, "tbx_name").Text = "VISA"
+                                    Press(a, "btn_ok")
+                                End Sub)
+                            Press(d, "btn_add_item")
+                            Press(d, "btn_ok")
+                        End Sub)
+                    Press(f, "btn_creditcard")
+                    f.Close()
+                End Sub)
+            form.ShowDialog()
+        End Using
+        CheckErrors()
+        Assert.Equal({"VISA|1"}, Rows("SELECT credit_card_name, seq FROM MST_CREDITCARD").Rows.Cast(Of DataRow)().Select(Function(r) r(0) & "|" & r(1)).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SpecEtc_ByAttending_SavesTheChoice()
         Sql("DELETE FROM MST_SPEC_ACCNT_SETTING")
         Sql("INSERT INTO MST_SPEC_ACCNT_SETTING (id, spec_accnt_new1) VALUES (1, 0)")
