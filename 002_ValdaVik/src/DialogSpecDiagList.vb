@@ -23,8 +23,8 @@ Public Class DialogSpecDiagList
     ''' </summary>
     Private m_DiagTypu As FormSpecDiagnosis.DIAG_TYPE = FormSpecDiagnosis.DIAG_TYPE.General
     ''' <summary>
-    ''' Set after any add, edit or delete, and used only to make Cancel ask before discarding. A
-    ''' drag reorder does not set it, so Cancel after reordering alone closes without asking.
+    ''' Set after any add, edit, delete or drag reorder, and used only to make Cancel ask before
+    ''' discarding.
     ''' </summary>
     Private m_IsAddDeleted As Boolean = False
 
@@ -114,7 +114,7 @@ Public Class DialogSpecDiagList
 
         W.EraseNotice()
 
-        ' The confirmation is only asked when something was added, edited or deleted.
+        ' The confirmation is only asked when something was added, edited, deleted or reordered.
         If m_IsAddDeleted Then
             If MessageBox.Show(SSTR.msg_cnl_quest, SCPT.comfirm, MessageBoxButtons.YesNo, _
                                MessageBoxIcon.Information, _
@@ -268,6 +268,7 @@ Public Class DialogSpecDiagList
             ' row.
             this_c1fg.Row = If(int_current_row_index2 < this_c1fg.Rows.Count, int_current_row_index2, int_current_row_index2 - 1)
         End If
+        m_IsAddDeleted = True
 
     End Sub
 
@@ -463,6 +464,7 @@ Public Class DialogSpecDiagList
         If this_c1fg.Rows.Count > this_c1fg.Rows.Fixed Then
             this_c1fg.Row = If(int_current_row_index2 < this_c1fg.Rows.Count, int_current_row_index2, int_current_row_index2 - 1)
         End If
+        m_IsAddDeleted = True
 
     End Sub
 
