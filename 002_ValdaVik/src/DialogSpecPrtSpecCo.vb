@@ -73,7 +73,7 @@ Public Class DialogSpecPrtSpecCo
 
         EraseNotice()
 
-        ' The user is asked to confirm only after an add, edit or delete.
+        ' The user is asked to confirm only after an add, edit, delete or reorder.
         If _b_edited Then
             Dim result As DialogResult =
                 MessageBox.Show(
@@ -161,6 +161,7 @@ Public Class DialogSpecPrtSpecCo
         DisplayGrid()
 
         c1fg_spec_co.Row = _row
+        _b_edited = True
 
     End Sub
 
