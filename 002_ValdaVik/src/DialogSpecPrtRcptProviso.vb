@@ -97,6 +97,7 @@ Public Class DialogSpecPrtRcptProviso
         displayListing()
 
         c1fg_proviso.Row = row_selected
+        _is_list_changed = True
     End Sub
 
     Private Sub btn_add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_add_item.Click
