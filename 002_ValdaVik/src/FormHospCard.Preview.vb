@@ -527,6 +527,8 @@ Partial Public Class FormHospCard
         Dim fpreview As FormPrint = New FormPrint(layoutFILEPATH, c1Report)
         fpreview.StartPosition = FormStartPosition.CenterParent
         fpreview.ShowDialog(Me)
+        fpreview.Dispose()
+        c1Report.Dispose()
         Me.Cursor = Cursors.Default
 
     End Sub
