@@ -579,6 +579,9 @@ Public Class FormPetCommon
         CommonModule.EraseNotice()
 
         With c1fg_feedlot
+            If .Row < .Rows.Fixed Then
+                Return
+            End If
             Dim DataId As Integer = CInt(.Item(.Row, Common.CMN_DATAID_FEEDLOT))
             ' (0) assumes the selected grid row's id is still in daFeedlot.
             Dim dr As DataRow = daFeedlot.Select(Common.CMN_DATAID_FEEDLOT & " = " & DataId)(0)
@@ -742,6 +745,9 @@ Public Class FormPetCommon
         CommonModule.EraseNotice()
 
         With c1fg_likefood
+            If .Row < .Rows.Fixed Then
+                Return
+            End If
             Dim DataId As Integer = CInt(.Item(.Row, Common.CMN_DATAID_LIKEFOOD))
             ' (0) assumes the selected grid row's id is still in daLikeFood.
             Dim cmn_data_id As DataRow = daLikeFood.Select(Common.CMN_DATAID_LIKEFOOD & " = " & DataId)(0)
