@@ -46,6 +46,7 @@ Partial Public Class FormPetKind
                 ' Marks that other lists built from these tables are now stale.
                 _need_refresh = True
             End If
+            screen.Dispose()
 
         End With
     End Sub
@@ -151,6 +152,7 @@ Partial Public Class FormPetKind
                 AutoSizeCol(c1fg_haircolor)
                 _need_refresh = True
             End If
+            screen.Dispose()
         End With
     End Sub
 
@@ -179,6 +181,7 @@ Partial Public Class FormPetKind
                 AutoSizeCol(c1fg_haircolor)
                 _need_refresh = True
             End If
+            screen.Dispose()
 
         End With
     End Sub
@@ -271,6 +274,7 @@ Partial Public Class FormPetKind
                 AutoSizeCol(c1fg_character)
                 _need_refresh = True
             End If
+            screen.Dispose()
         End With
     End Sub
 
@@ -297,6 +301,7 @@ Partial Public Class FormPetKind
                 AutoSizeCol(c1fg_character)
                 _need_refresh = True
             End If
+            screen.Dispose()
 
         End With
     End Sub
@@ -390,6 +395,7 @@ Partial Public Class FormPetKind
                 AutoSizeCol(c1fg_build)
                 _need_refresh = True
             End If
+            screen.Dispose()
         End With
     End Sub
 
@@ -418,6 +424,7 @@ Partial Public Class FormPetKind
                 AutoSizeCol(c1fg_build)
                 _need_refresh = True
             End If
+            screen.Dispose()
         End With
     End Sub
 
