@@ -129,4 +129,24 @@ Public Class PetMasterTests
         Assert.Equal({"ドライフード|1"}, RowTexts("SELECT cmn_dietary, cmn_disp_order FROM MST_PET_DIETARY"))
         Assert.Equal({"療法食|1"}, RowTexts("SELECT cmn_feedlot, cmn_disp_order FROM MST_PET_FEEDLOT"))
     End Sub
+
+    <Fact>
+    Public Sub PetCommon_DoubleClickOnAnEmptyListDoesNothing()
+        Sql("DELETE FROM MST_PET_DIETARY; DELETE FROM MST_PET_FEEDLOT; DELETE FROM MST_PET_LIKEFOOD")
+        Dim result As DialogResult = DialogResult.None
+        Using main As New ValdaVik.FormMain, d As New ScreenDriver
+            d.On(Of ValdaVik.FormPetCommon)(Sub(f)
+                                                 ' A double-click on a list opens its edit, even with no row to edit.
+                                                 For Each grid In {"c1fg_dietary", "c1fg_feedlot", "c1fg_likefood"}
+                                                     CallWith(Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, grid), "OnDoubleClick", EventArgs.Empty)
+                                                 Next
+                                                 Press(f, "btn_cancel")
+                                                 result = f.DialogResult
+                                             End Sub)
+            d.RunHandler(main, "btn_Pet2_Click")
+            Assert.Empty(d.Errors)
+            Assert.Empty(d.Messages)
+        End Using
+        Assert.Equal(DialogResult.Cancel, result)
+    End Sub
 End Class
