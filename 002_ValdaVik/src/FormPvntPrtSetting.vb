@@ -60,9 +60,11 @@ Public Class FormPvntPrtSetting
     Private Sub btn_neko_co_Click(sender As Object, e As EventArgs) Handles btn_neko_co.Click
         MainForm.EraseNotice()
 
-        If (New DialogPvntNekoKensaCo).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            MainForm.ShowNotice(My.Resources.gjp, Me)
-        End If
+        Using dlg As New DialogPvntNekoKensaCo
+            If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                MainForm.ShowNotice(My.Resources.gjp, Me)
+            End If
+        End Using
 
     End Sub
 
@@ -74,8 +76,10 @@ Public Class FormPvntPrtSetting
     Private Sub btn_abt_co_Click(sender As Object, e As EventArgs) Handles btn_abt_co.Click
         MainForm.EraseNotice()
 
-        If (New DialogPvntPrtAntibodyTestCo).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            MainForm.ShowNotice(My.Resources.gjo, Me)
-        End If
+        Using dlg As New DialogPvntPrtAntibodyTestCo
+            If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                MainForm.ShowNotice(My.Resources.gjo, Me)
+            End If
+        End Using
     End Sub
 End Class
