@@ -18,10 +18,11 @@ Public Class FormReserve
     End Sub
 
     Private Sub btn_reserve_dates_Click(sender As Object, e As EventArgs) Handles btn_reserve_dates.Click
-        Dim frm As New DialogReserveDates
-        If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ShowNotice(Labels.DialogReserve.RESERVE_DATES_ADDED, Me)
-        End If
+        Using frm As New DialogReserveDates
+            If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                ShowNotice(Labels.DialogReserve.RESERVE_DATES_ADDED, Me)
+            End If
+        End Using
     End Sub
 
     ''' <summary>
