@@ -1352,13 +1352,10 @@ Namespace Global.W
 
             If IO.File.Exists(filepath) Then
                 Try
-                    Using fs As New System.IO.FileStream(filepath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                        ' A file that loads as a non-metafile image fails this cast and returns
-                        ' Nothing.
-                        temp_meta = CType(Image.FromStream(fs), Metafile)
-
-                        fs.Close()
-                    End Using
+                    Dim fs As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(filepath))
+                    ' A file that loads as a non-metafile image fails this cast and returns
+                    ' Nothing.
+                    temp_meta = CType(Image.FromStream(fs), Metafile)
 
                 Catch ex As Exception
                     'ダイアログなし
