@@ -273,10 +273,12 @@ Public Class PreventionMasterTests
         Assert.Equal({"False|False|True|True"}, RowTexts("SELECT month_03, month_04, month_05, month_06 FROM MST_PVNT_PRT_FILA_MONTH"))
     End Sub
 
+    ''' <summary>The flea and tick screen reads its kinds by hidden SQL, so the read fails: Load shows
+    ''' the error and the screen closes.</summary>
     <Fact>
     Public Sub FleaAndTick_StopsAtHiddenText()
         Dim met = Run("btn_YoyakuShochi4_Click", GetType(FormPvntNomi), "", Nothing)
-        Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.FormPvntNomi.FormPvntNomi_Load"))
+        Assert.StartsWith("MSG MessageBoxForm|", Assert.Single(met))
     End Sub
 
     ''' <summary>The health centres: the two stored centres are listed; an edit with no row chosen is
