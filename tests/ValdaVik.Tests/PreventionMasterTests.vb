@@ -386,6 +386,28 @@ Public Class PreventionMasterTests
         Assert.Equal({"True", "O’Neil 様は来院できません", "延期のお知らせ", "True", "体調不良", "True", "代理入力"}, row.ItemArray.Select(Function(v) CStr(v)).ToArray())
     End Sub
 
+    ''' <summary>A postponement title longer than its 50 bytes is cut after the last whole character
+    ''' (here 回, whose second byte looks like a first byte) and saved so.</summary>
+    <Fact>
+    Public Sub PrtSetting_RabiesNoticeComments_LongTitleIsCutOnACharacter()
+        Sql("DELETE FROM MST_PRT_SETTING")
+        Sql("INSERT INTO MST_PRT_SETTING (jissi_type_0, jissi_hosoku_0, jissi_type_1, jissi_hosoku_1, jissi_yobi_1) VALUES (1, N'', N'', 1, N'')")
+        Using main As New FormMain, d As New ScreenDriver
+            d.On(Of FormPvntPrtSetting)(Sub(f)
+                                            Press(f, "btn_kyoken_co")
+                                            f.Close()
+                                        End Sub)
+            d.On(Of DialogPvntKyokenCo)(Sub(k)
+                                            Member(Of TextBox)(k, "tbx_postpone_title").Text = "狂犬病予防注射の延期のお知らせ（体調不良のため次回の来院日に接種します）"
+                                            Press(k, "btn_ok")
+                                        End Sub)
+            d.Answers.Enqueue(DialogResult.Yes)
+            d.RunHandler(main, "btn_YoyakuShochi6_Click")
+            Assert.Empty(Origins(d))
+        End Using
+        Assert.Equal("狂犬病予防注射の延期のお知らせ（体調不良のため次回", CStr(Value("SELECT jissi_type_1 FROM MST_PRT_SETTING")))
+    End Sub
+
     ''' <summary>The cat test comments: the two stored rows are listed; an edit with no row chosen is
     ''' refused, a row is added and one deleted; saving rewrites the rows by their print order, and the
     ''' update's text quotes are hidden text (W.ap.E), so the save rolls back and shows the error.</summary>
