@@ -8,7 +8,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    internal partial class ad
+    internal partial class DialogInsPf
     {
         private void InitializeComponent()
         {
@@ -688,7 +688,7 @@ namespace w
             this.lbl_msg3_cap.Text = "";
             this.pnl_msg3.Controls.Add(this.lbl_msg3_cap);
             //
-            // ad
+            // DialogInsPf
             //
             this.AutoScaleDimensions = new SizeF(6F, 12F);
             this.AutoScaleMode = AutoScaleMode.Font;
@@ -697,7 +697,7 @@ namespace w
             this.FormBorderStyle = FormBorderStyle.FixedDialog;
             this.MaximizeBox = false;
             this.MinimizeBox = false;
-            this.Name = "ad";
+            this.Name = "DialogInsPf";
             this.StartPosition = FormStartPosition.CenterParent;
             this.ResumeLayout(false);
         }

@@ -8,10 +8,10 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace w
 {
-    internal partial class ad
+    internal partial class DialogInsPf
     {
         // 保険の内容と前回の入力を画面に出す
-        private void ad_Load(object sender, EventArgs e)
+        private void DialogInsPf_Load(object sender, EventArgs e)
         {
             pnl_sales_edit.Visible = data_mem != null;
             if (data_mem == null)
@@ -39,7 +39,7 @@ namespace w
             update_web_display();
         }
 
-        private void ad_Shown(object sender, EventArgs e)
+        private void DialogInsPf_Shown(object sender, EventArgs e)
         {
             btn_dummy.Focus();
         }

@@ -14,7 +14,7 @@ using System.Windows.Forms;
 namespace w
 {
     [DesignerGenerated()]
-    internal partial class ad : Form
+    internal partial class DialogInsPf : Form
     {
         private IContainer components;
 
@@ -652,10 +652,10 @@ namespace w
         /// takes a member row and leaves ds_ins null, so the handlers that use ds_ins need this
         /// one.
         /// </summary>
-        internal ad(ac.DataSet_SpecIns _data, PetRecord _frm_car, string _min_ins_date, string _max_ins_date, int _session_limit)
+        internal DialogInsPf(ac.DataSet_SpecIns _data, PetRecord _frm_car, string _min_ins_date, string _max_ins_date, int _session_limit)
         {
-            Load += ad_Load;
-            Shown += ad_Shown;
+            Load += DialogInsPf_Load;
+            Shown += DialogInsPf_Shown;
             ds_ins = default;
             is_registered = false;
             min_ins_date_text = "";
@@ -708,10 +708,10 @@ namespace w
             session_limit = _session_limit;
         }
 
-        internal ad(DataRow _dataMem, string _min_ins_date, string _max_ins_date)
+        internal DialogInsPf(DataRow _dataMem, string _min_ins_date, string _max_ins_date)
         {
-            Load += ad_Load;
-            Shown += ad_Shown;
+            Load += DialogInsPf_Load;
+            Shown += DialogInsPf_Shown;
             ds_ins = default;
             is_registered = false;
             min_ins_date_text = "";
