@@ -197,20 +197,5 @@ namespace EvviZo
 		{
 			throw new NotSupportedException("FormSpreadsheet.xcp");
 		}
-
-		// frm_prtsetting: the print setting dialog kept through the proxy the piece names lg, as the other
-		// short-named fields are (rcy is _frm_prtsetting).
-		internal class lg
-		{
-			internal static DialogPrintSettingSpreadSheet bbsi(FormSpreadsheet form)
-			{
-				return form.rcy;
-			}
-
-			internal static void υ(FormSpreadsheet form, DialogPrintSettingSpreadSheet value)
-			{
-				form.rcy = value;
-			}
-		}
 	}
 }

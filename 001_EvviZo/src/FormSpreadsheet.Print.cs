@@ -134,13 +134,13 @@ namespace EvviZo
         {
             get
             {
-                return lg.bbsi(this);
+                return FormSpreadsheetAccessors.GetPrintSettings(this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                lg.υ(this, value);
+                FormSpreadsheetAccessors.SetPrintSettings(this, value);
             }
         }
 
