@@ -170,7 +170,7 @@ namespace w
         /// this class is marshaled to.
         /// </summary>
         [StructLayout(LayoutKind.Sequential, CharSet = CharSet.Unicode)]
-        private class fn
+        private class CREDENTIAL
         {
             public uint Flags;
             public CRED_TYPE Type;

@@ -182,11 +182,11 @@ namespace w
                 ProjectData.ClearProjectError();
             }
         }
-        private static fn[] EnumServices()
+        private static CREDENTIAL[] EnumServices()
         {
             int enumarated = 0;
             IntPtr arrayOfStruct = IntPtr.Zero;
-            List<fn> enumStruct = new List<fn>();
+            List<CREDENTIAL> enumStruct = new List<CREDENTIAL>();
             try
             {
                 // The call fills enumarated with the entry count and arrayOfStruct with the start
@@ -200,9 +200,9 @@ namespace w
                     int num2 = checked(enumarated - 1);
                     for (int i = num; i <= num2; i = checked(i + 1))
                     {
-                        enumStruct.Add((fn)Marshal.PtrToStructure(Marshal.ReadIntPtr(intPtr), typeof(fn)));
+                        enumStruct.Add((CREDENTIAL)Marshal.PtrToStructure(Marshal.ReadIntPtr(intPtr), typeof(CREDENTIAL)));
                         // Each slot in the returned block is a pointer to a structure, so the
-                        // pointer is read first and then marshalled into fn; the cursor then
+                        // pointer is read first and then marshalled into CREDENTIAL; the cursor then
                         // advances by one pointer width, which is 4 bytes in a 32-bit process and
                         // 8 in a 64-bit one.
                         intPtr = intPtr + IntPtr.Size;
@@ -217,7 +217,7 @@ namespace w
                 // Null is returned only when marshalling or the call throws. Callers that loop
                 // over the result must be ready for it, as IsServiceRunning is through its own
                 // catch.
-                fn[] result = null;
+                CREDENTIAL[] result = null;
                 ProjectData.ClearProjectError();
                 return result;
             }
@@ -235,12 +235,12 @@ namespace w
             bool result = false;
             try
             {
-                fn[] array = EnumServices();
-                fn[] array2 = array;
+                CREDENTIAL[] array = EnumServices();
+                CREDENTIAL[] array2 = array;
                 int i = 0;
                 while (i < array2.Length)
                 {
-                    fn serviceStateInfo = array2[i];
+                    CREDENTIAL serviceStateInfo = array2[i];
                     // The false argument to CompareString means text comparison is off, so "Svc"
                     // and "svc" are treated as different names.
                     bool flag = Operators.CompareString(serviceStateInfo.TargetName, sName, false) == 0;
