@@ -505,7 +505,7 @@ namespace EvviZo
             // ''現在利用可能なサイズを取得しています
             // ''なおかつINCH→MMに変換してます　1INC=25.4MM
             RectangleF CPArea = new RectangleF((float)(Area.X * 0.254d), (float)(Area.Y * 0.254d), (float)(Area.Width * 0.254d), (float)(Area.Height * 0.254d));
-            FormPrint.fh PrintMarg = new FormPrint.fh();
+            FormPrint.MarginSetting PrintMarg = new FormPrint.MarginSetting();
 
             switch (PaperType ?? "")
             {

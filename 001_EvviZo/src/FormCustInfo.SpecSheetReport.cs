@@ -604,7 +604,7 @@ namespace EvviZo
 			System.Drawing.Printing.Margins margins = document.DefaultPageSettings.Margins;
 			RectangleF printableArea = document.DefaultPageSettings.PrintableArea;
 			RectangleF printableAreaMm = new RectangleF((float)((double)printableArea.X * 0.254), (float)((double)printableArea.Y * 0.254), (float)((double)printableArea.Width * 0.254), (float)((double)printableArea.Height * 0.254));
-			FormPrint.fh marginMm = new FormPrint.fh();
+			FormPrint.MarginSetting marginMm = new FormPrint.MarginSetting();
 			string paper = paperSize;
 			if (Operators.CompareString(paper, global::w.ac.A4PORT, false) == 0)
 			{

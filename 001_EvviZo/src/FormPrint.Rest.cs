@@ -9,22 +9,10 @@ using Microsoft.Win32;
 
 namespace EvviZo
 {
-    // The rest of FormPrint: the margin struct its callers fill, the display of the printer
-    // settings, the registry read matching SavePrinterSetting, and the handlers its designer part
-    // wires.
+    // The rest of FormPrint: the display of the printer settings, the registry read matching
+    // SavePrinterSetting, and the handlers its designer part wires.
     public partial class FormPrint
     {
-        /// <summary>
-        /// Page margins in millimetres (the callers convert them to hundredths of an inch).
-        /// </summary>
-        internal struct fh
-        {
-            public double Top_mm;
-            public double Bottom_mm;
-            public double Left_mm;
-            public double Right_mm;
-        }
-
         private void FormPrint_Shown(object sender, EventArgs e)
         {
             this.btn_print.Focus();
