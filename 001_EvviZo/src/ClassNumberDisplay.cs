@@ -389,7 +389,7 @@ namespace w
         }
     }
 
-    internal class c : Page
+    internal class ShellThumbnail : Page
     {
         /// <summary>
         /// Mirrors the shell STRRET layout. The 520-byte buffer is 260 UTF-16 characters.
@@ -629,7 +629,7 @@ namespace w
             return result;
         }
 
-        public c()
+        public ShellThumbnail()
         {
             maxImgLength = 260;
         }

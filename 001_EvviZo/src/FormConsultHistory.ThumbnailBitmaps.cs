@@ -257,7 +257,7 @@ namespace EvviZo
 			try
 			{
 				string path = global::w.ClinicSettings.GetMoviePath() + (string)global::g.kk.xpx() + Conversions.ToString(row[(string)global::g.kk.aaqu()]);
-				global::w.c movie = new global::w.c();
+				global::w.ShellThumbnail movie = new global::w.ShellThumbnail();
 				try
 				{
 					System.Drawing.Bitmap canvas = new System.Drawing.Bitmap(this.nae, this.naf);
@@ -267,7 +267,7 @@ namespace EvviZo
 						try
 						{
 							int left = 0;
-							global::w.c reader = movie;
+							global::w.ShellThumbnail reader = movie;
 							string moviePath = path;
 							System.Drawing.Size size = new System.Drawing.Size(this.nae, this.naf);
 							System.Drawing.Image frame = reader.GetThumbnailImage(moviePath, size);

@@ -197,7 +197,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormDM.WriteDmText_Kyoken");
 		}
 
-		// WriteDmText (PetKind; the piece names it c, which the type w.c hides)
+		// WriteDmText (PetKind; the piece names it c)
 		private void WriteDmText_PetKind(string text, DataTable table)
 		{
 			throw new NotSupportedException("FormDM.WriteDmText_PetKind");
