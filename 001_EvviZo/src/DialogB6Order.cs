@@ -227,7 +227,7 @@ namespace EvviZo
 
         private void btn_print_Click(object sender, EventArgs e)
         {
-            string path = Class.Ut.PATH_RESOURCE_DIR + My.Resources.Resources.B6_ORDER_XLSX_FILE;
+            string path = w.ac.PATH_RESOURCE_DIR + My.Resources.Resources.B6_ORDER_XLSX_FILE;
             // When the bundled spreadsheet is missing, nothing happens and the dialog stays open;
             // no message is shown.
             if (System.IO.File.Exists(path))
@@ -245,7 +245,7 @@ namespace EvviZo
 
         private void btn_web_Click(object sender, EventArgs e)
         {
-            string path = Class.Ut.URI_B6_ORDER;
+            string path = w.ac.URI_B6_ORDER;
             // The address is passed to the shell, which opens it in the default browser; the
             // dialog closes right away without waiting.
             System.Diagnostics.Process.Start(path);
