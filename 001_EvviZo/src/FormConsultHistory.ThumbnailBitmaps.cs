@@ -267,10 +267,8 @@ namespace EvviZo
 						try
 						{
 							int left = 0;
-							global::w.ShellThumbnail reader = movie;
-							string moviePath = path;
 							System.Drawing.Size size = new System.Drawing.Size(this.nae, this.naf);
-							System.Drawing.Image frame = reader.GetThumbnailImage(moviePath, size);
+							System.Drawing.Image frame = movie.GetThumbnailImage(path, size);
 							try
 							{
 								graphics.DrawImage(frame, left, 0, frame.Width, frame.Height);

@@ -236,11 +236,10 @@ namespace w
             try
             {
                 CREDENTIAL[] array = EnumServices();
-                CREDENTIAL[] array2 = array;
                 int i = 0;
-                while (i < array2.Length)
+                while (i < array.Length)
                 {
-                    CREDENTIAL serviceStateInfo = array2[i];
+                    CREDENTIAL serviceStateInfo = array[i];
                     // The false argument to CompareString means text comparison is off, so "Svc"
                     // and "svc" are treated as different names.
                     bool flag = Operators.CompareString(serviceStateInfo.TargetName, sName, false) == 0;
