@@ -131,7 +131,7 @@ Partial Public Class FormRewriteCard
     End Sub
 
     Private Sub btn_add_co_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_add_co.Click
-        If New DialogRewriteCommentAddEdit(cbbx_print_type.SelectedIndex, GetMaxCharSize(), GetLineCount(), dt_co, Nothing).ShowDialog(Me) = DialogResult.OK Then
+        If New DialogRewriteCommentAddEdit(cbbx_print_type.SelectedIndex, GetLineCount(), GetMaxCharSize(), dt_co, Nothing).ShowDialog(Me) = DialogResult.OK Then
             ShowCommentGrid()
             c1fg_co.Row = c1fg_co.Rows.Count - 1
             co_status_changed = True
@@ -146,7 +146,7 @@ Partial Public Class FormRewriteCard
         ' The record number shown in the grid row must exist in dt_co, because the first match is
         ' taken.
         Dim row As DataRow = dt_co.Select("" & cono)(0)
-        If New DialogRewriteCommentAddEdit(cbbx_print_type.SelectedIndex, GetMaxCharSize(), GetLineCount(), dt_co, row).ShowDialog(Me) = DialogResult.OK Then
+        If New DialogRewriteCommentAddEdit(cbbx_print_type.SelectedIndex, GetLineCount(), GetMaxCharSize(), dt_co, row).ShowDialog(Me) = DialogResult.OK Then
             ShowCommentGrid()
             ' The grid is redisplayed, so the edited record is found again by its number rather
             ' than by its old row index.
