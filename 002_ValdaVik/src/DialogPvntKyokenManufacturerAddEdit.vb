@@ -101,9 +101,9 @@ Public Class DialogPvntKyokenManufacturerAddEdit
             Dim in_drw_r_manufacturer As DataRow
             in_drw_r_manufacturer = Me.g_dt_manufacturer_list.NewRow
 
-            ' New code is the highest existing code plus one, so codes 1, 4 and 7 give 8. The
-            ' table must already hold at least one row.
-            in_drw_r_manufacturer(dtClmCode) = CInt(Me.g_dt_manufacturer_list.Select(Nothing, dtClmCode & " Desc")(0).Item(dtClmCode)) + 1
+            ' New code is the highest existing code plus one, so codes 1, 4 and 7 give 8. An
+            ' empty table starts at 1.
+            in_drw_r_manufacturer(dtClmCode) = If(Me.g_dt_manufacturer_list.Rows.Count = 0, 0, CInt(Me.g_dt_manufacturer_list.Select(Nothing, dtClmCode & " Desc")(0).Item(dtClmCode))) + 1
             in_drw_r_manufacturer(dtClmManufacturer) = Me.tbx_manufacturer.Text
             ' Order number is counted before the row is added, so a list of 5 rows gives the new
             ' row 6.
