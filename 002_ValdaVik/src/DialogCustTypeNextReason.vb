@@ -50,7 +50,7 @@ Public Class DialogCustTypeNextReason
         ' category.
         c1fg_custtype.Row = 1
         SetNextReasonInfo()
-        If c1fg_next_reason.Rows.Count >= c1fg_next_reason.Rows.Fixed Then
+        If c1fg_next_reason.Rows.Count > c1fg_next_reason.Rows.Fixed Then
             c1fg_next_reason.Row = c1fg_next_reason.Rows.Fixed
         End If
     End Sub
