@@ -576,6 +576,7 @@ Public Class DialogCustTypeNextReason
 
             Next
         End With
+        m_is_edited = True
     End Sub
 #End Region
 
