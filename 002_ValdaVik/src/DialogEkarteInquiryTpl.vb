@@ -292,6 +292,7 @@ Partial Public Class DialogEkarteInquiryTpl
             dtTpl.Select(col & Ea.OperatorEqual & CStr(get_otid))(0).Item(col) = 1 + i - c1fg.Rows.Fixed
 
         Next
+        isModified = True
     End Sub
 
     Private Sub c1fg_title_DoubleClick(sender As Object, e As System.EventArgs) Handles c1fg_title.DoubleClick
