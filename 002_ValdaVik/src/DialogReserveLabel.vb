@@ -61,7 +61,7 @@ Partial Public Class DialogReserveLabel
 #Region "キャンセルボタン"
     Private Sub btn_cancel_Click(sender As Object, e As EventArgs) Handles btn_cancel.Click
         W.CommonModule.EraseNotice()
-        ' A drag reorder does not set this flag, so only add, edit or delete trigger the prompt.
+        ' Add, edit, delete and a drag reorder set this flag, and any of them triggers the prompt.
         If is_change_reserve Then
             If MessageBox.Show("保存されていない変更があります。よろしいですか？", "キャンセル処理", MessageBoxButtons.YesNo, _
                                 MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
@@ -210,6 +210,8 @@ Partial Public Class DialogReserveLabel
             c1fg_rsvlbl.Item(i, "rsvlbl_sort_no") = sort_no
             sort_no = sort_no + 1
         Next
+
+        is_change_reserve = True
 
     End Sub
 #End Region
