@@ -310,6 +310,7 @@ Public Class FormEkarteMedicalTerm
             Next
             cateseq += 1
         Next
+        isChanged = True
     End Sub
 
     Private Sub c1fg_cate_mid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) _
@@ -464,6 +465,7 @@ Public Class FormEkarteMedicalTerm
                 End If
             Next
         End If
+        isChanged = True
     End Sub
 
     Private Sub c1fg_med_term_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) _
