@@ -514,6 +514,7 @@ Public Class FormInput
         Next i
 
         dt_master_input.Rows(0)(col) = sb.ToString()
+        is_changed = True
 
     End Sub
 
