@@ -187,6 +187,8 @@ Partial Public Class FormImgCategory
 
         Next
 
+        data_changed = True
+
     End Sub
 
 #End Region
@@ -509,6 +511,8 @@ Partial Public Class FormImgCategory
 
             rowNo += 1
         Next
+
+        data_changed = True
 
     End Sub
 #End Region

@@ -138,7 +138,7 @@ Partial Public Class FormImgCategory
     Private Sub Cancel(ByVal sender As Object, ByVal e As EventArgs) Handles btn_cancel.Click
         EraseNotice()
 
-        ' If no add, edit or delete was done (on the categories or their groups), the dialog closes without asking.
+        ' If no add, edit, delete or row drag was done (on the categories or their groups), the dialog closes without asking.
         If Not aln_f_change_data AndAlso Not data_changed Then
             'フォームにCancelを返却
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
