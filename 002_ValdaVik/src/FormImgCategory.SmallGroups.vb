@@ -118,6 +118,7 @@ Partial Public Class FormImgCategory
                 i_grp += 1
             Next
         End With
+        data_changed = True
     End Sub
 
     'その他グリッドに選択された小分類のその他情報を表示する
