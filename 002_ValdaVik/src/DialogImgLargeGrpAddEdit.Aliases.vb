@@ -1,5 +1,4 @@
-' DialogImgLargeGrpAddEdit: the column names, captions and messages its pieces use and
-' W.CommonModule's helpers (quaravel).
+' DialogImgLargeGrpAddEdit: the column names, captions and messages its pieces use.
 Partial Class DialogImgLargeGrpAddEdit
 
     Private NotInheritable Class field
@@ -69,9 +68,5 @@ Partial Class DialogImgLargeGrpAddEdit
             Return "登録"
         End Get
     End Property
-
-    Private NotInheritable Class quaravel
-        Inherits Global.W.CommonModule
-    End Class
 
 End Class

@@ -61,11 +61,11 @@ Public Class DialogImgLargeGrpAddEdit
         End If
 
         '''// コントロールの挙動設定
-        AddHandler tbx_large_grp.Enter, AddressOf quaravel.ChangeControlBackColor_Enter
-        AddHandler tbx_large_grp.Enter, AddressOf quaravel.text_ime_HIRAGANA
-        AddHandler tbx_large_grp.Leave, AddressOf quaravel.ChangeControlBackColor_Leave
-        AddHandler tbx_large_grp.KeyPress, AddressOf quaravel.cannot_break_down_notation_ConcreteProductCode
-        AddHandler tbx_large_grp.TextChanged, AddressOf quaravel.TextBoxTextChangedCheck
+        AddHandler tbx_large_grp.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_large_grp.Enter, AddressOf CommonModule.text_ime_HIRAGANA
+        AddHandler tbx_large_grp.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
+        AddHandler tbx_large_grp.KeyPress, AddressOf CommonModule.cannot_break_down_notation_ConcreteProductCode
+        AddHandler tbx_large_grp.TextChanged, AddressOf CommonModule.TextBoxTextChangedCheck
         Me.tbx_large_grp.ImeMode = ImeMode.Hiragana
 
     End Sub

@@ -1,10 +1,5 @@
-' DialogRewriteOldChar: W.CommonModule's helpers and the old character's column name under the names its pieces use.
+' DialogRewriteOldChar: the old character's column name under the name its pieces use.
 Partial Public Class DialogRewriteOldChar
-
-    ''' <summary>共通処理 (W.CommonModule)</summary>
-    Private NotInheritable Class s
-        Inherits Global.W.CommonModule
-    End Class
 
     ' fields: 旧文字の列名
     Private NotInheritable Class fields

@@ -13,8 +13,8 @@ Public Class DialogRewriteOldChar
         ' CStr throws on DBNull, so the field must hold text. MaxLength 248 limits only typing, so
         ' longer stored text still loads.
         tbx_oldchar.Text = CStr(row_edit.Item(fields.old_char))
-        AddHandler tbx_oldchar.Enter, AddressOf s.ChangeControlBackColor_Enter
-        AddHandler tbx_oldchar.Leave, AddressOf s.ChangeControlBackColor_Leave
+        AddHandler tbx_oldchar.Enter, AddressOf CommonModule.ChangeControlBackColor_Enter
+        AddHandler tbx_oldchar.Leave, AddressOf CommonModule.ChangeControlBackColor_Leave
     End Sub
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
         ' Edits the caller's row in place; Cancel never touches it.

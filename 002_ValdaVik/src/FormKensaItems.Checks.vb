@@ -134,11 +134,6 @@ Partial Public Class FormKensaItems
                " WHERE " & ColumnName.CODE & " IN (" & String.Join(",", names) & ")"
     End Function
 
-    ' 共通処理 (W.CommonModule)
-    Private NotInheritable Class c
-        Inherits Global.W.CommonModule
-    End Class
-
     ' SQL の組み立て
     Private NotInheritable Class global_cls
         Friend NotInheritable Class SqlIS

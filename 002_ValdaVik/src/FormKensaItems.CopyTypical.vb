@@ -7,7 +7,7 @@ Partial Public Class FormKensaItems
     ''' 基準値のコピー: コピー元の基準値 (下限・上限) を、チェックしたコピー先へ写す
     ''' </summary>
     Private Sub btn_copy_typical_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_copy_typical.Click
-        c.EraseNotice()
+        CommonModule.EraseNotice()
         If Not axa.ContainsKey(cbbx_copy_typical_src.SelectedIndex) Then
             Return
         End If
@@ -57,7 +57,7 @@ Partial Public Class FormKensaItems
     ''' 一時保存: 検査項目を一時テーブルへ保存し、保存日時をレジストリに残して中断する
     ''' </summary>
     Private Sub btn_save_temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save_temp.Click
-        c.EraseNotice()
+        CommonModule.EraseNotice()
         Using conn As New SqlConnection(sm.CONNECTION_STRING)
             conn.Open()
             Dim comm As SqlCommand = conn.CreateCommand()

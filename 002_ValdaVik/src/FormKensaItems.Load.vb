@@ -61,9 +61,9 @@ Partial Public Class FormKensaItems
         Using da1
             da1.Fill(Me.blood_exam_user)
         End Using
-        c.SetC1FlexGridBase(Me.c1fg_kensa_items)
-        c.SetC1SortGlyphAsc(Me.c1fg_kensa_items)
-        c.SetC1RowGlyph(Me.c1fg_kensa_items)
+        CommonModule.SetC1FlexGridBase(Me.c1fg_kensa_items)
+        CommonModule.SetC1SortGlyphAsc(Me.c1fg_kensa_items)
+        CommonModule.SetC1RowGlyph(Me.c1fg_kensa_items)
 
         ' Slot i comes from row i-1 in the order the query returned. If there are fewer than four
         ' profile rows, Rows(i - 1) throws.
@@ -128,7 +128,7 @@ Partial Public Class FormKensaItems
         Me.btn_dummy.Focus()
     End Sub
     Private Sub btn_commit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_commit.Click
-        c.EraseNotice()
+        CommonModule.EraseNotice()
         ' Button2 (No) is the default, so pressing Enter does not write to the database.
         If MessageBox.Show(sm.Msg(sm.TYPE.Q, sm.MODE.Update), _
                              sm.STR.CONFIRM, _
@@ -318,7 +318,7 @@ Partial Public Class FormKensaItems
         ' blood_exam_item.
         Dim dialog As New DialogKensaItemAddEdit(Me.blood_exam_item, Me.blood_exam_user, -1)
         If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            c.ShowNotice(sm.STR.COMPLETE_ADD_SUCCESS, Me)
+            CommonModule.ShowNotice(sm.STR.COMPLETE_ADD_SUCCESS, Me)
             ' Passes the table row count as the grid row to select. With one fixed row and, for
             ' example, 10 items, that is grid row 10, the last row. Because rows are sorted by
             ' item code, the new item is not necessarily that row.
@@ -341,7 +341,7 @@ Partial Public Class FormKensaItems
                 dialog = New DialogKensaItemAddEdit(Me.blood_exam_item, Me.blood_exam_user, row)
             End If
             If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                c.ShowNotice(sm.STR.COMPLETE_UPDATE_SUCCESS, Me)
+                CommonModule.ShowNotice(sm.STR.COMPLETE_UPDATE_SUCCESS, Me)
 
                 ' The grid is rebuilt from the edited table and the same row index is reselected,
                 ' so the range panel shows the values after the edit.
