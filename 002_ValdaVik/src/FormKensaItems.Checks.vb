@@ -9,11 +9,11 @@ Partial Public Class FormKensaItems
     ''' <returns>問題がなければ True</returns>
     Private Function CheckItemsAll() As Boolean
         Dim pairs As String()() = {
-            New String() {sm.CLM.DOG_PLAIN_MIN, sm.CLM.DOG_PLAIN_MAX}, New String() {sm.CLM.DOG_GLUC_MIN, sm.CLM.DOG_GLUC_MAX},
-            New String() {sm.CLM.DOG_ACID_MIN, sm.CLM.DOG_ACID_MAX}, New String() {sm.CLM.CAT_PLAIN_MIN, sm.CLM.CAT_PLAIN_MAX},
-            New String() {sm.CLM.CAT_GLUC_MIN, sm.CLM.CAT_GLUC_MAX}, New String() {sm.CLM.CAT_ACID_MIN, sm.CLM.CAT_ACID_MAX},
-            New String() {sm.CLM.TYPICAL_USER1_MIN, sm.CLM.TYPICAL_USER1_MAX}, New String() {sm.CLM.TYPICAL_USER2_MIN, sm.CLM.TYPICAL_USER2_MAX},
-            New String() {sm.CLM.TYPICAL_USER3_MIN, sm.CLM.TYPICAL_USER3_MAX}, New String() {sm.CLM.TYPICAL_USER4_MIN, sm.CLM.TYPICAL_USER4_MAX}}
+            New String() {KensaConst.CLM.DOG_PLAIN_MIN, KensaConst.CLM.DOG_PLAIN_MAX}, New String() {KensaConst.CLM.DOG_GLUC_MIN, KensaConst.CLM.DOG_GLUC_MAX},
+            New String() {KensaConst.CLM.DOG_ACID_MIN, KensaConst.CLM.DOG_ACID_MAX}, New String() {KensaConst.CLM.CAT_PLAIN_MIN, KensaConst.CLM.CAT_PLAIN_MAX},
+            New String() {KensaConst.CLM.CAT_GLUC_MIN, KensaConst.CLM.CAT_GLUC_MAX}, New String() {KensaConst.CLM.CAT_ACID_MIN, KensaConst.CLM.CAT_ACID_MAX},
+            New String() {KensaConst.CLM.TYPICAL_USER1_MIN, KensaConst.CLM.TYPICAL_USER1_MAX}, New String() {KensaConst.CLM.TYPICAL_USER2_MIN, KensaConst.CLM.TYPICAL_USER2_MAX},
+            New String() {KensaConst.CLM.TYPICAL_USER3_MIN, KensaConst.CLM.TYPICAL_USER3_MAX}, New String() {KensaConst.CLM.TYPICAL_USER4_MIN, KensaConst.CLM.TYPICAL_USER4_MAX}}
         For Each row As DataRow In Me.blood_exam_item.Rows
             If row.RowState = DataRowState.Deleted Then
                 Continue For
@@ -25,7 +25,7 @@ Partial Public Class FormKensaItems
                 Dim low As Object = row(pair(0))
                 Dim high As Object = row(pair(1))
                 If IsNumeric(low) AndAlso IsNumeric(high) AndAlso CDbl(low) > CDbl(high) Then
-                    MessageBox.Show(CStr(row(sm.CLM.KENSA_ITEM_NAME)) & sm.STR.RANGE_ERROR, sm.STR.CONFIRM, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show(CStr(row(KensaConst.CLM.KENSA_ITEM_NAME)) & KensaConst.STR.RANGE_ERROR, KensaConst.STR.CONFIRM, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return False
                 End If
             Next
@@ -37,8 +37,8 @@ Partial Public Class FormKensaItems
     ''' 検査項目を登録する (一時保存の時は一時テーブル、それ以外はマスタ)
     ''' </summary>
     Private Sub CommitUpdateDB()
-        Dim table As String = If(Me.blood_exam_item_tmp, sm.TMP_BLOOD_EXAM_ITEM, sm.MST_BLOOD_EXAM_ITEM)
-        Using conn As New SqlConnection(sm.CONNECTION_STRING)
+        Dim table As String = If(Me.blood_exam_item_tmp, KensaConst.TMP_BLOOD_EXAM_ITEM, KensaConst.MST_BLOOD_EXAM_ITEM)
+        Using conn As New SqlConnection(KensaConst.CONNECTION_STRING)
             conn.Open()
             Dim comm As SqlCommand = conn.CreateCommand()
             comm.Transaction = conn.BeginTransaction()
@@ -144,7 +144,7 @@ Partial Public Class FormKensaItems
     End Class
 
     ' 基準値の枠の見出し
-    Private NotInheritable Class I
+    Private NotInheritable Class TypicalTitle
         Friend Shared ReadOnly Property KENSA_TYPICAL_TITLE2 As String
             Get
                 Return "基準値 (コード "
@@ -158,7 +158,7 @@ Partial Public Class FormKensaItems
     End Class
 
     ' 検査項目画面の定数: テーブル名・接続 (W.ad)、列名 (MST_BLOOD_EXAM_ITEM, MST_BLOOD_EXAM_USER)・文言
-    Private NotInheritable Class sm
+    Private NotInheritable Class KensaConst
         Friend Enum TYPE As Integer
             Q
         End Enum
@@ -168,7 +168,7 @@ Partial Public Class FormKensaItems
 
         ''' <summary>種類と処理に応じたメッセージ</summary>
         Friend Shared Function Msg(ByVal type As TYPE, ByVal mode As MODE) As String
-            If type = sm.TYPE.Q AndAlso mode = sm.MODE.Update Then
+            If type = KensaConst.TYPE.Q AndAlso mode = KensaConst.MODE.Update Then
                 Return "検査項目を登録します。よろしいですか？"
             End If
             Return ""

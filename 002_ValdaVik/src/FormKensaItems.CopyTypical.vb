@@ -23,17 +23,17 @@ Partial Public Class FormKensaItems
             Dim dest_high As String = Nothing
             Select Case CInt(cbx.Tag)
                 Case 1
-                    dest_low = sm.CLM.TYPICAL_USER1_MIN
-                    dest_high = sm.CLM.TYPICAL_USER1_MAX
+                    dest_low = KensaConst.CLM.TYPICAL_USER1_MIN
+                    dest_high = KensaConst.CLM.TYPICAL_USER1_MAX
                 Case 2
-                    dest_low = sm.CLM.TYPICAL_USER2_MIN
-                    dest_high = sm.CLM.TYPICAL_USER2_MAX
+                    dest_low = KensaConst.CLM.TYPICAL_USER2_MIN
+                    dest_high = KensaConst.CLM.TYPICAL_USER2_MAX
                 Case 3
-                    dest_low = sm.CLM.TYPICAL_USER3_MIN
-                    dest_high = sm.CLM.TYPICAL_USER3_MAX
+                    dest_low = KensaConst.CLM.TYPICAL_USER3_MIN
+                    dest_high = KensaConst.CLM.TYPICAL_USER3_MAX
                 Case 4
-                    dest_low = sm.CLM.TYPICAL_USER4_MIN
-                    dest_high = sm.CLM.TYPICAL_USER4_MAX
+                    dest_low = KensaConst.CLM.TYPICAL_USER4_MIN
+                    dest_high = KensaConst.CLM.TYPICAL_USER4_MAX
                 Case Else
                     Continue For
             End Select
@@ -58,12 +58,12 @@ Partial Public Class FormKensaItems
     ''' </summary>
     Private Sub btn_save_temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save_temp.Click
         CommonModule.EraseNotice()
-        Using conn As New SqlConnection(sm.CONNECTION_STRING)
+        Using conn As New SqlConnection(KensaConst.CONNECTION_STRING)
             conn.Open()
             Dim comm As SqlCommand = conn.CreateCommand()
             comm.Transaction = conn.BeginTransaction()
             Try
-                comm.CommandText = "DELETE FROM " & sm.TMP_BLOOD_EXAM_ITEM
+                comm.CommandText = "DELETE FROM " & KensaConst.TMP_BLOOD_EXAM_ITEM
                 comm.ExecuteNonQuery()
                 comm.CommandText = BuildTmpExamItemInsertSql(Me.blood_exam_item)
                 If comm.CommandText <> "" Then

@@ -50,14 +50,14 @@ Partial Public Class FormKensaItems
         ' blood_exam_item_tmp decides whether the temporary or the master item table is loaded.
         ' The same table is later edited in place by the dialogs.
         Dim da As New SqlDataAdapter(global_cls.SqlIS.GetSelectSQL() & _
-                        If(Me.blood_exam_item_tmp, sm.TMP_BLOOD_EXAM_ITEM, sm.MST_BLOOD_EXAM_ITEM), sm.CONNECTION_STRING)
+                        If(Me.blood_exam_item_tmp, KensaConst.TMP_BLOOD_EXAM_ITEM, KensaConst.MST_BLOOD_EXAM_ITEM), KensaConst.CONNECTION_STRING)
         Using da
 
             da.Fill(Me.blood_exam_item)
         End Using
 
         Dim da1 As New SqlDataAdapter(global_cls.SqlIS.GetSelectSQL() & _
-                         sm.MST_BLOOD_EXAM_USER, sm.CONNECTION_STRING)
+                         KensaConst.MST_BLOOD_EXAM_USER, KensaConst.CONNECTION_STRING)
         Using da1
             da1.Fill(Me.blood_exam_user)
         End Using
@@ -69,10 +69,10 @@ Partial Public Class FormKensaItems
         ' profile rows, Rows(i - 1) throws.
         For i = 1 To 4
             Dim drs As DataRow = Me.blood_exam_user.Rows(i - 1)
-            Dim typical_name As String = If(IsDBNull(drs(sm.CLM.EXAM_USER_TITLE)), "", CStr(drs(sm.CLM.EXAM_USER_TITLE)))
+            Dim typical_name As String = If(IsDBNull(drs(KensaConst.CLM.EXAM_USER_TITLE)), "", CStr(drs(KensaConst.CLM.EXAM_USER_TITLE)))
             ' A null display flag throws InvalidCastException here, unlike the title, which falls
             ' back to empty.
-            Dim is_typical As Boolean = CBool(drs(sm.CLM.EXAM_USER_DISPLAY))
+            Dim is_typical As Boolean = CBool(drs(KensaConst.CLM.EXAM_USER_DISPLAY))
 
             Dim lbl_user_typical As Label = Nothing
             Dim pnl_typical As Panel = Nothing
@@ -109,9 +109,9 @@ Partial Public Class FormKensaItems
                 cbx_copy_typical_dest.Text = typical_name
             Else
                 'ラベルに名前加える
-                lbl_user_typical.Text = sm.[IsNot]
+                lbl_user_typical.Text = KensaConst.[IsNot]
                 'チェックボックス名消す
-                cbx_copy_typical_dest.Text = sm.[IsNot]
+                cbx_copy_typical_dest.Text = KensaConst.[IsNot]
                 ' A hidden profile is disabled and unchecked so that it can never be chosen as a
                 ' copy destination.
                 cbx_copy_typical_dest.Enabled = False
@@ -130,8 +130,8 @@ Partial Public Class FormKensaItems
     Private Sub btn_commit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_commit.Click
         CommonModule.EraseNotice()
         ' Button2 (No) is the default, so pressing Enter does not write to the database.
-        If MessageBox.Show(sm.Msg(sm.TYPE.Q, sm.MODE.Update), _
-                             sm.STR.CONFIRM, _
+        If MessageBox.Show(KensaConst.Msg(KensaConst.TYPE.Q, KensaConst.MODE.Update), _
+                             KensaConst.STR.CONFIRM, _
                              MessageBoxButtons.YesNo, _
                              MessageBoxIcon.Asterisk, _
                              MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
@@ -164,40 +164,40 @@ Partial Public Class FormKensaItems
         Next
 
         ' Grid rows are ordered by item code, not by display number.
-        For Each row As DataRow In copy_table.Select(Nothing, sm.CLM.ITEM_CODE)
-            Dim display_no As Integer = CInt(row(sm.CLM.DISPLAY_NO))
+        For Each row As DataRow In copy_table.Select(Nothing, KensaConst.CLM.ITEM_CODE)
+            Dim display_no As Integer = CInt(row(KensaConst.CLM.DISPLAY_NO))
             Dim kensa_group_name As String
-            If IsDBNull(row(sm.CLM.KENSA_ITEM_NAME)) Then
+            If IsDBNull(row(KensaConst.CLM.KENSA_ITEM_NAME)) Then
                 kensa_group_name = ""
             Else
-                kensa_group_name = CStr(row(sm.CLM.KENSA_ITEM_NAME))
+                kensa_group_name = CStr(row(KensaConst.CLM.KENSA_ITEM_NAME))
             End If
             ' Sub item name, unit and display digit are converted without a null check, so a null
             ' in any of them throws InvalidCastException.
-            Dim kensa_item_name As String = CStr(row(sm.CLM.KENSA_SUB_ITEM_NAME))
-            Dim unit As String = CStr(row(sm.CLM.UNIT))
-            Dim display_digit As String = CStr(row(sm.CLM.DISPLAY_DIGIT))
+            Dim kensa_item_name As String = CStr(row(KensaConst.CLM.KENSA_SUB_ITEM_NAME))
+            Dim unit As String = CStr(row(KensaConst.CLM.UNIT))
+            Dim display_digit As String = CStr(row(KensaConst.CLM.DISPLAY_DIGIT))
 
             Dim typical_user2 As String
-            If IsDBNull(row(sm.CLM.TYPICAL_USER2)) Then
+            If IsDBNull(row(KensaConst.CLM.TYPICAL_USER2)) Then
                 typical_user2 = ""
             Else
-                typical_user2 = CStr(row(sm.CLM.TYPICAL_USER2))
+                typical_user2 = CStr(row(KensaConst.CLM.TYPICAL_USER2))
             End If
             Dim typical_user3 As String
-            If IsDBNull(row(sm.CLM.TYPICAL_USER3)) Then
+            If IsDBNull(row(KensaConst.CLM.TYPICAL_USER3)) Then
                 typical_user3 = ""
             Else
-                typical_user3 = CStr(row(sm.CLM.TYPICAL_USER3))
+                typical_user3 = CStr(row(KensaConst.CLM.TYPICAL_USER3))
             End If
             Dim typical_user4 As String
-            If IsDBNull(row(sm.CLM.TYPICAL_USER4)) Then
+            If IsDBNull(row(KensaConst.CLM.TYPICAL_USER4)) Then
                 typical_user4 = ""
             Else
-                typical_user4 = CStr(row(sm.CLM.TYPICAL_USER4))
+                typical_user4 = CStr(row(KensaConst.CLM.TYPICAL_USER4))
             End If
 
-            Dim item_code As Integer = CInt(row(sm.CLM.ITEM_CODE))
+            Dim item_code As Integer = CInt(row(KensaConst.CLM.ITEM_CODE))
 
             ' The array order must match the grid column layout. Display number and item code are
             ' read back from these columns when selecting and editing. Profile 1's name is not a
@@ -226,38 +226,38 @@ Partial Public Class FormKensaItems
             Me.c1fg_kensa_items.RemoveItem()
         Next
 
-        For Each row As DataRow In Me.blood_exam_item.Select(Nothing, sm.CLM.ITEM_CODE)
-            Dim display_no As Integer = CInt(row(sm.CLM.DISPLAY_NO))
+        For Each row As DataRow In Me.blood_exam_item.Select(Nothing, KensaConst.CLM.ITEM_CODE)
+            Dim display_no As Integer = CInt(row(KensaConst.CLM.DISPLAY_NO))
             Dim kensa_group_name As String
-            If IsDBNull(row(sm.CLM.KENSA_ITEM_NAME)) Then
+            If IsDBNull(row(KensaConst.CLM.KENSA_ITEM_NAME)) Then
                 kensa_group_name = ""
             Else
-                kensa_group_name = CStr(row(sm.CLM.KENSA_ITEM_NAME))
+                kensa_group_name = CStr(row(KensaConst.CLM.KENSA_ITEM_NAME))
             End If
-            Dim kensa_item_name As String = CStr(row(sm.CLM.KENSA_SUB_ITEM_NAME))
-            Dim unit As String = CStr(row(sm.CLM.UNIT))
-            Dim display_digit As String = CStr(row(sm.CLM.DISPLAY_DIGIT))
+            Dim kensa_item_name As String = CStr(row(KensaConst.CLM.KENSA_SUB_ITEM_NAME))
+            Dim unit As String = CStr(row(KensaConst.CLM.UNIT))
+            Dim display_digit As String = CStr(row(KensaConst.CLM.DISPLAY_DIGIT))
 
             Dim typical_user2 As String
-            If IsDBNull(row(sm.CLM.TYPICAL_USER2)) Then
+            If IsDBNull(row(KensaConst.CLM.TYPICAL_USER2)) Then
                 typical_user2 = ""
             Else
-                typical_user2 = CStr(row(sm.CLM.TYPICAL_USER2))
+                typical_user2 = CStr(row(KensaConst.CLM.TYPICAL_USER2))
             End If
             Dim typical_user3 As String
-            If IsDBNull(row(sm.CLM.TYPICAL_USER3)) Then
+            If IsDBNull(row(KensaConst.CLM.TYPICAL_USER3)) Then
                 typical_user3 = ""
             Else
-                typical_user3 = CStr(row(sm.CLM.TYPICAL_USER3))
+                typical_user3 = CStr(row(KensaConst.CLM.TYPICAL_USER3))
             End If
             Dim typical_user4 As String
-            If IsDBNull(row(sm.CLM.TYPICAL_USER4)) Then
+            If IsDBNull(row(KensaConst.CLM.TYPICAL_USER4)) Then
                 typical_user4 = ""
             Else
-                typical_user4 = CStr(row(sm.CLM.TYPICAL_USER4))
+                typical_user4 = CStr(row(KensaConst.CLM.TYPICAL_USER4))
             End If
 
-            Dim item_code As Integer = CInt(row(sm.CLM.ITEM_CODE))
+            Dim item_code As Integer = CInt(row(KensaConst.CLM.ITEM_CODE))
 
             Dim s As Object() = {"", display_no, kensa_group_name, kensa_item_name, unit, display_digit, typical_user2, typical_user3, typical_user4, item_code}
             Me.c1fg_kensa_items.AddItem(s)
@@ -269,19 +269,19 @@ Partial Public Class FormKensaItems
     End Sub
     Private Sub c1fg_kensa_items_SelChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c1fg_kensa_items.SelChange
         If Me.c1fg_kensa_items.Row >= Me.c1fg_kensa_items.Rows.Fixed Then
-            Dim item_code As String = CStr(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, sm.COL.ITEM_CODE))
-            Me.gbx_typical.Text = I.KENSA_TYPICAL_TITLE2 & item_code & I.KENSA_TYPICAL_TITLE3
-            Dim item_no As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, sm.CLM.DISPLAY_NO))
+            Dim item_code As String = CStr(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, KensaConst.COL.ITEM_CODE))
+            Me.gbx_typical.Text = TypicalTitle.KENSA_TYPICAL_TITLE2 & item_code & TypicalTitle.KENSA_TYPICAL_TITLE3
+            Dim item_no As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, KensaConst.CLM.DISPLAY_NO))
             Dim item As DataRow = Nothing
             ' Display number -1 marks an item with no display position. More than one item can
             ' have it, so those items are found by item code instead.
             If item_no <> -1 Then
                 '項目表示順をキーにとる
-                item = Me.blood_exam_item.Select(sm.WHERE.DISPLAY_NO & item_no)(0)
+                item = Me.blood_exam_item.Select(KensaConst.WHERE.DISPLAY_NO & item_no)(0)
             Else
                 '表示順が-1の場合はコードをキーにとる
-                Dim code As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, sm.CLM.ITEM_CODE))
-                item = Me.blood_exam_item.Select(sm.WHERE.ITEM_CODE & code)(0)
+                Dim code As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, KensaConst.CLM.ITEM_CODE))
+                item = Me.blood_exam_item.Select(KensaConst.WHERE.ITEM_CODE & code)(0)
             End If
             Me.SelectItem(item)
         End If
@@ -294,16 +294,16 @@ Partial Public Class FormKensaItems
         End If
     End Sub
     Private Sub SelectItem(ByVal item As DataRow)
-        Me.ShowTypicalValue(item(sm.CLM.DOG_PLAIN_MIN), item(sm.CLM.DOG_PLAIN_MAX), Me.lbl_dog_p_low, Me.lbl_dog_p_high)
-        Me.ShowTypicalValue(item(sm.CLM.DOG_ACID_MIN), item(sm.CLM.DOG_ACID_MAX), Me.lbl_dog_a_low, Me.lbl_dog_a_high)
-        Me.ShowTypicalValue(item(sm.CLM.DOG_GLUC_MIN), item(sm.CLM.DOG_GLUC_MAX), Me.lbl_dog_g_low, Me.lbl_dog_g_high)
-        Me.ShowTypicalValue(item(sm.CLM.CAT_PLAIN_MIN), item(sm.CLM.CAT_PLAIN_MAX), Me.lbl_cat_k_low, Me.lbl_cat_k_high)
-        Me.ShowTypicalValue(item(sm.CLM.CAT_ACID_MIN), item(sm.CLM.CAT_ACID_MAX), Me.lbl_cat_a_low, Me.lbl_cat_a_high)
-        Me.ShowTypicalValue(item(sm.CLM.CAT_GLUC_MIN), item(sm.CLM.CAT_GLUC_MAX), Me.lbl_cat_g_low, Me.lbl_cat_g_high)
-        Me.ShowTypicalValue(item(sm.CLM.TYPICAL_USER1_MIN), item(sm.CLM.TYPICAL_USER1_MAX), Me.lbl_user1_low, Me.lbl_user1_high)
-        Me.ShowTypicalValue(item(sm.CLM.TYPICAL_USER2_MIN), item(sm.CLM.TYPICAL_USER2_MAX), Me.lbl_user2_low, Me.lbl_user2_high)
-        Me.ShowTypicalValue(item(sm.CLM.TYPICAL_USER3_MIN), item(sm.CLM.TYPICAL_USER3_MAX), Me.lbl_user3_low, Me.lbl_user3_high)
-        Me.ShowTypicalValue(item(sm.CLM.TYPICAL_USER4_MIN), item(sm.CLM.TYPICAL_USER4_MAX), Me.lbl_user4_low, Me.lbl_user4_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.DOG_PLAIN_MIN), item(KensaConst.CLM.DOG_PLAIN_MAX), Me.lbl_dog_p_low, Me.lbl_dog_p_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.DOG_ACID_MIN), item(KensaConst.CLM.DOG_ACID_MAX), Me.lbl_dog_a_low, Me.lbl_dog_a_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.DOG_GLUC_MIN), item(KensaConst.CLM.DOG_GLUC_MAX), Me.lbl_dog_g_low, Me.lbl_dog_g_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.CAT_PLAIN_MIN), item(KensaConst.CLM.CAT_PLAIN_MAX), Me.lbl_cat_k_low, Me.lbl_cat_k_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.CAT_ACID_MIN), item(KensaConst.CLM.CAT_ACID_MAX), Me.lbl_cat_a_low, Me.lbl_cat_a_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.CAT_GLUC_MIN), item(KensaConst.CLM.CAT_GLUC_MAX), Me.lbl_cat_g_low, Me.lbl_cat_g_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.TYPICAL_USER1_MIN), item(KensaConst.CLM.TYPICAL_USER1_MAX), Me.lbl_user1_low, Me.lbl_user1_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.TYPICAL_USER2_MIN), item(KensaConst.CLM.TYPICAL_USER2_MAX), Me.lbl_user2_low, Me.lbl_user2_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.TYPICAL_USER3_MIN), item(KensaConst.CLM.TYPICAL_USER3_MAX), Me.lbl_user3_low, Me.lbl_user3_high)
+        Me.ShowTypicalValue(item(KensaConst.CLM.TYPICAL_USER4_MIN), item(KensaConst.CLM.TYPICAL_USER4_MAX), Me.lbl_user4_low, Me.lbl_user4_high)
     End Sub
     ''' <summary>
     ''' A null bound is shown as an empty label, not as zero.
@@ -318,7 +318,7 @@ Partial Public Class FormKensaItems
         ' blood_exam_item.
         Dim dialog As New DialogKensaItemAddEdit(Me.blood_exam_item, Me.blood_exam_user, -1)
         If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            CommonModule.ShowNotice(sm.STR.COMPLETE_ADD_SUCCESS, Me)
+            CommonModule.ShowNotice(KensaConst.STR.COMPLETE_ADD_SUCCESS, Me)
             ' Passes the table row count as the grid row to select. With one fixed row and, for
             ' example, 10 items, that is grid row 10, the last row. Because rows are sorted by
             ' item code, the new item is not necessarily that row.
@@ -328,7 +328,7 @@ Partial Public Class FormKensaItems
     Private Sub btn_edit_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit_item.Click
         If Me.c1fg_kensa_items.Row >= Me.c1fg_kensa_items.Rows.Fixed Then
             '行が表示順の<0じゃない場合
-            Dim display_no As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, sm.CLM.DISPLAY_NO))
+            Dim display_no As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, KensaConst.CLM.DISPLAY_NO))
             Dim dialog As DialogKensaItemAddEdit
             ' Items with a display number are opened by that number. Items at -1 are passed as the
             ' DataRow itself, because their number does not identify a single row.
@@ -336,12 +336,12 @@ Partial Public Class FormKensaItems
                 dialog = New DialogKensaItemAddEdit(Me.blood_exam_item, Me.blood_exam_user, display_no)
             Else
                 '表示順が<0の場合はコードの値を取る
-                Dim code As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, sm.CLM.ITEM_CODE))
-                Dim row As DataRow = Me.blood_exam_item.Select(sm.WHERE.ITEM_CODE & code)(0)
+                Dim code As Integer = CInt(Me.c1fg_kensa_items.Item(Me.c1fg_kensa_items.Row, KensaConst.CLM.ITEM_CODE))
+                Dim row As DataRow = Me.blood_exam_item.Select(KensaConst.WHERE.ITEM_CODE & code)(0)
                 dialog = New DialogKensaItemAddEdit(Me.blood_exam_item, Me.blood_exam_user, row)
             End If
             If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                CommonModule.ShowNotice(sm.STR.COMPLETE_UPDATE_SUCCESS, Me)
+                CommonModule.ShowNotice(KensaConst.STR.COMPLETE_UPDATE_SUCCESS, Me)
 
                 ' The grid is rebuilt from the edited table and the same row index is reselected,
                 ' so the range panel shows the values after the edit.
