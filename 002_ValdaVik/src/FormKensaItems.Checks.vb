@@ -93,14 +93,14 @@ Partial Public Class FormKensaItems
     ''' <summary>
     ''' 検査項目の使用を解除する SQL
     ''' </summary>
-    Private Function axd(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer)) As String
+    Private Function SetNotUseSql(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer)) As String
         Return CodesSql(cmd, codes, 0)
     End Function
 
     ''' <summary>
     ''' 選択された検査項目の表示順を更新する SQL
     ''' </summary>
-    Private Function axd(ByVal cmd As SqlCommand, ByVal rows As DataRow()) As String
+    Private Function UpdateOrderSql(ByVal cmd As SqlCommand, ByVal rows As DataRow()) As String
         cmd.Parameters.Clear()
         Dim sql As New System.Text.StringBuilder
         For i As Integer = 0 To rows.Length - 1
@@ -115,7 +115,7 @@ Partial Public Class FormKensaItems
     ''' <summary>
     ''' 検査項目を使用にする SQL
     ''' </summary>
-    Private Function axe(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer)) As String
+    Private Function SetUseSql(ByVal cmd As SqlCommand, ByVal codes As List(Of Integer)) As String
         Return CodesSql(cmd, codes, 1)
     End Function
 

@@ -8,7 +8,7 @@ Partial Public Class FormKensaItems
     ''' </summary>
     Private Sub btn_copy_typical_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_copy_typical.Click
         CommonModule.EraseNotice()
-        If Not axa.ContainsKey(cbbx_copy_typical_src.SelectedIndex) Then
+        If Not typical_items.ContainsKey(cbbx_copy_typical_src.SelectedIndex) Then
             Return
         End If
         ' コピー元の列 (5 を超える区分はコンボで選んだユーザー基準値)

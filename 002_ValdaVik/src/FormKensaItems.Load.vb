@@ -19,16 +19,12 @@ Partial Public Class FormKensaItems
 
     Public Sub New()
         Me.InitializeComponent()
-        Me.awv = Me.blood_exam_item
-        Me.axa = Me.typical_items
     End Sub
     ''' <summary>
     ''' is_tmp selects the temporary item table instead of the master table in LoadData.
     ''' </summary>
     Public Sub New(ByVal is_tmp As Boolean, ByVal modify_date As String)
         Me.InitializeComponent()
-        Me.awv = Me.blood_exam_item
-        Me.axa = Me.typical_items
         Me.blood_exam_item_tmp = is_tmp
         Me.modify_date = modify_date
     End Sub

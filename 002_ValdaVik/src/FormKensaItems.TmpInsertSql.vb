@@ -157,35 +157,35 @@ Partial Public Class FormKensaItems
         Dim ret As Boolean = False
         Dim dtMstBlood As New DataTable
         Dim notSelectedCodes, selectedCodes As List(Of Integer)
-        Using sqlAdapter As New SqlDataAdapter("SELECT * FROM " & TableName.MST_BLOOD_EXAM_ITEM, TableName.W)
+        Using sqlAdapter As New SqlDataAdapter("SELECT * FROM " & TableName.MST_BLOOD_EXAM_ITEM, ClsConst.CONN_STR_1)
             sqlAdapter.Fill(dtMstBlood)
         End Using
 
         notSelectedCodes = New List(Of Integer)
         selectedCodes = New List(Of Integer)
-        ' Every master code goes into exactly one of the two lists, depending on whether awv
+        ' Every master code goes into exactly one of the two lists, depending on whether blood_exam_item
         ' holds a row with that code.
-        SplitExamItemCodes(awv, selectedCodes, notSelectedCodes)
+        SplitExamItemCodes(blood_exam_item, selectedCodes, notSelectedCodes)
 
-        Using sqlConnect As New SqlConnection(TableName.W)
+        Using sqlConnect As New SqlConnection(ClsConst.CONN_STR_1)
             Dim sqlCommand As SqlCommand = sqlConnect.CreateCommand()
             sqlConnect.Open()
             ' All three statements below run on this one transaction, so a failure in any of
             ' them also undoes the ones already executed.
             sqlCommand.Transaction = sqlConnect.BeginTransaction()
             Try
-                sqlCommand.CommandText = axd(sqlCommand, notSelectedCodes)
+                sqlCommand.CommandText = SetNotUseSql(sqlCommand, notSelectedCodes)
                 ' An empty string means there is nothing to run. ExecuteNonQuery throws
                 ' InvalidOperationException on empty CommandText, so the call is skipped
                 ' instead.
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
-                sqlCommand.CommandText = axe(sqlCommand, selectedCodes)
+                sqlCommand.CommandText = SetUseSql(sqlCommand, selectedCodes)
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
-                sqlCommand.CommandText = axd(sqlCommand, awv.Select(ColumnName.ITEM_ID))
+                sqlCommand.CommandText = UpdateOrderSql(sqlCommand, blood_exam_item.Select(ColumnName.ITEM_ID))
                 If sqlCommand.CommandText <> "" Then
                     sqlCommand.ExecuteNonQuery()
                 End If
@@ -209,7 +209,7 @@ Partial Public Class FormKensaItems
     Private Sub SplitExamItemCodes(ByVal selectedItems As DataTable,
                                    ByRef selectedCodes As List(Of Integer), ByRef notSelectedCodes As List(Of Integer))
         Dim dtMstBlood As New DataTable
-        Using sqlAdapter As New SqlDataAdapter("SELECT * FROM " & TableName.MST_BLOOD_EXAM_ITEM, TableName.W)
+        Using sqlAdapter As New SqlDataAdapter("SELECT * FROM " & TableName.MST_BLOOD_EXAM_ITEM, ClsConst.CONN_STR_1)
             sqlAdapter.Fill(dtMstBlood)
         End Using
 

@@ -4,9 +4,7 @@ Imports C1.Win.C1FlexGrid
 Partial Public Class FormKensaItems
     Inherits System.Windows.Forms.Form
 
-    Dim awv As DataTable
-    Dim axa As Dictionary(Of Integer, Integer)
-    Private axc As Boolean
+    Private is_name_sort As Boolean
 
 #Region "typical inspection item"
 
@@ -34,10 +32,10 @@ Partial Public Class FormKensaItems
             Dim leci_kensa_code As Integer = CInt(c1fg_kensa_items(c1fg_kensa_items.Row, W.ap.cqx))
             ' Takes the first row matching the code. It assumes the selected code is still present
             ' in the table.
-            Dim delrows As DataRow = awv.Select(String.Format(W.ap.ctr, CStr(leci_kensa_code)))(0)
-            awv.Rows.Remove(delrows)
+            Dim delrows As DataRow = blood_exam_item.Select(String.Format(W.ap.ctr, CStr(leci_kensa_code)))(0)
+            blood_exam_item.Rows.Remove(delrows)
             '行番号の再設定
-            Dim setrows As DataRow() = awv.Select(Nothing, W.ap.cqx)
+            Dim setrows As DataRow() = blood_exam_item.Select(Nothing, W.ap.cqx)
             For row_cnt As Integer = 0 To setrows.Length - 1
                 setrows(row_cnt).Item(W.ap.cqx) = row_cnt + 1
             Next
@@ -64,17 +62,17 @@ Partial Public Class FormKensaItems
             SetGridColor(flexGrid(flexGrid.Row, W.ap.ctf))
             flexGrid.AllowSorting = AllowSortingEnum.SingleColumn
 
-            ' When axc is True the list is sorted by name. Row dragging is enabled only in
+            ' When is_name_sort is True the list is sorted by name. Row dragging is enabled only in
             ' set-order view, because a drag rewrites the order from grid positions.
-            If axc = True Then
+            If is_name_sort = True Then
 
                 flexGrid.Sort(SortFlags.Ascending, flexGrid.Cols(W.ap.cqx).Index)
-                axc = False
+                is_name_sort = False
                 c1fg_kensa_items.AllowDragging = AllowDraggingEnum.Rows
                 flexGrid.ShowCursor = True
             Else
                 flexGrid.Sort(SortFlags.Ascending, flexGrid.Cols(W.ap.cby).Index)
-                axc = True
+                is_name_sort = True
                 c1fg_kensa_items.AllowDragging = AllowDraggingEnum.None
                 flexGrid.ShowCursor = False
             End If
@@ -85,8 +83,8 @@ Partial Public Class FormKensaItems
             End If
             flexGrid.EndUpdate()
         End If
-        ' This runs on every click, not only header clicks, so the sort panel always reflects axc.
-        Call SetSortInfo(pnl_sort_info, axc)
+        ' This runs on every click, not only header clicks, so the sort panel always reflects is_name_sort.
+        Call SetSortInfo(pnl_sort_info, is_name_sort)
     End Sub
 
     ''' <summary>
@@ -101,7 +99,7 @@ Partial Public Class FormKensaItems
 
             If sort_kbn = -1 Then
                 c1fg_kensa_items(row_cnt, W.ap.cqx) = kensa_row * (-1)
-                awv.Select(String.Format(W.ap.ctr, CStr(kensa_row)))(0).Item(W.ap.cqx) = kensa_row * (-1)
+                blood_exam_item.Select(String.Format(W.ap.ctr, CStr(kensa_row)))(0).Item(W.ap.cqx) = kensa_row * (-1)
             End If
         Next
     End Sub
@@ -117,10 +115,10 @@ Partial Public Class FormKensaItems
 
             Dim sort_kbn As Integer = CInt(c1fg_kensa_items(row_cnt, W.ap.ctf))
             If sort_kbn <> -1 Then
-                awv.Select(String.Format(W.ap.csa, add_dq(sort_kbn)))(0).Item(W.ap.cqx) = kensa_row
+                blood_exam_item.Select(String.Format(W.ap.csa, add_dq(sort_kbn)))(0).Item(W.ap.cqx) = kensa_row
             Else
                 new_kensa_row = CInt(c1fg_kensa_items(row_cnt, W.ap.cqx))
-                awv.Select(String.Format(W.ap.ctq, CStr(new_kensa_row), W.ap.bcr))(0).Item(W.ap.cqx) = kensa_row
+                blood_exam_item.Select(String.Format(W.ap.ctq, CStr(new_kensa_row), W.ap.bcr))(0).Item(W.ap.cqx) = kensa_row
             End If
 
             c1fg_kensa_items(row_cnt, W.ap.cqx) = kensa_row
@@ -146,9 +144,9 @@ Partial Public Class FormKensaItems
             leci_control.Enabled = True
         Next
 
-        If axa.ContainsKey(cbbx_copy_typical_src.SelectedIndex) Then
+        If typical_items.ContainsKey(cbbx_copy_typical_src.SelectedIndex) Then
             For Each leci_control As Control In gbx_copy_typical_dest.Controls
-                If leci_control.Tag IsNot Nothing AndAlso CInt(leci_control.Tag) = axa.Item(cbbx_copy_typical_src.SelectedIndex) Then
+                If leci_control.Tag IsNot Nothing AndAlso CInt(leci_control.Tag) = typical_items.Item(cbbx_copy_typical_src.SelectedIndex) Then
                     ' This assumes every matching control in the group box is a CheckBox.
                     With CType(leci_control, CheckBox)
                         .Checked = False
@@ -172,7 +170,7 @@ Partial Public Class FormKensaItems
     End Sub
 
     ''' <summary>
-    ''' Flags 0 to 5 choose a fixed title. Any other flag uses axa for the selected source, which
+    ''' Flags 0 to 5 choose a fixed title. Any other flag uses typical_items for the selected source, which
     ''' throws if that index is not a key. A mapped value outside 1 to 4 returns an empty string.
     ''' </summary>
     Private Function set_tmp_kensa_title_name(ByVal leci_kensa_flg As Integer, ByVal leci_kensa_high_flg As Boolean) As String
@@ -197,7 +195,7 @@ Partial Public Class FormKensaItems
                 leci_pre_kensa_title =
                     If(leci_kensa_high_flg, W.ap.cqk, W.ap.cql)
             Case Else
-                Select Case axa.Item(cbbx_copy_typical_src.SelectedIndex)
+                Select Case typical_items.Item(cbbx_copy_typical_src.SelectedIndex)
                     Case 1
                         leci_pre_kensa_title =
                             If(leci_kensa_high_flg, W.ap.cqm, W.ap.cqn)
@@ -229,7 +227,7 @@ Partial Public Class FormKensaItems
     ''' the registry value is still reset. A failure in Open is outside the Try, so it propagates
     ''' and skips the reset.
     ''' </summary>
-    Private Sub Wd()
+    Private Sub ClearTmpBloodExamItem()
         Dim conn As New SqlConnection(W.ClsConst.CONN_STR_1)
         Using conn
             Dim comm As SqlCommand = conn.CreateCommand()

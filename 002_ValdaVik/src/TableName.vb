@@ -1,10 +1,5 @@
-' TableName: 接続文字列とテーブル名 (W.ad) の別名
+' TableName: テーブル名 (W.ad) の別名
 Partial Friend NotInheritable Class TableName
-    Friend Shared ReadOnly Property W As String
-        Get
-            Return Global.W.ClsConst.CONN_STR_1
-        End Get
-    End Property
     Friend Shared ReadOnly Property MST_BLOOD_EXAM_ITEM As String
         Get
             Return Global.W.ClsConst.MST_BLOOD_EXAM_ITEM
