@@ -25,7 +25,7 @@ Partial Public Class FormPetKind
 
             ' A row below Rows.Fixed means no data row is selected.
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
@@ -38,7 +38,7 @@ Partial Public Class FormPetKind
             ' passed along.
             Dim screen As New DialogPetBreedAddEdit(dt_breed, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)), row)
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_edit_ok, Me)
+                W.ShowNotice(Messages.noti_edit_ok, Me)
                 refresh_grid_breed(get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk)))
                 '수정된 행 위치로 이동
                 .Row = .FindRow(pk_breed, .Rows.Fixed, .Cols(fn_breed_pk).Index, True)
@@ -58,18 +58,18 @@ Partial Public Class FormPetKind
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
 
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
             ' Each kind must keep at least one entry, so the last data row cannot be deleted.
             If .Rows.Count - .Rows.Fixed = 1 Then
-                Msg.exclamation(rsx.error_is_last_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.error_is_last_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
             ' Button2 (Cancel) is the default, so pressing Enter does not delete.
-            If Msg.Ok_cancel(format_(ws.ask_delete_data, get_row_data_str(.Item(.Row, fn_breed_name))), rsx.msgbox_title_ask_delete, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
+            If Msg.Ok_cancel(format_(Questions.ask_delete_data, get_row_data_str(.Item(.Row, fn_breed_name))), Messages.msgbox_title_ask_delete, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
                 'pk 얻기
                 Dim pk_breed As Integer = get_row_data_int(.Item(.Row, fn_breed_pk))
 
@@ -92,7 +92,7 @@ Partial Public Class FormPetKind
                 refresh_grid_breed(pk_kind)
                 ''' 선택행 기억/재설정
                 W.SelectNearRow(current_pos, c1fg_breed)
-                W.ShowNotice(rsx.noti_delete_ok, Me)
+                W.ShowNotice(Messages.noti_delete_ok, Me)
                 _need_refresh = True
             End If
         End With
@@ -141,7 +141,7 @@ Partial Public Class FormPetKind
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
             Dim screen As New DialogPetHairColorAddEdit(dt_haircolor, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)))
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_add_ok, Me)
+                W.ShowNotice(Messages.noti_add_ok, Me)
                 ' The new row is taken to be the one with the highest key in the whole table,
                 ' across all kinds, so the later search only finds it if the dialog gave it the
                 ' largest key.
@@ -163,7 +163,7 @@ Partial Public Class FormPetKind
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
 
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
@@ -174,7 +174,7 @@ Partial Public Class FormPetKind
             Dim row As DataRow = rows(0)
             Dim screen As New DialogPetHairColorAddEdit(dt_haircolor, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)), row)
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_edit_ok, Me)
+                W.ShowNotice(Messages.noti_edit_ok, Me)
                 refresh_grid_haircolor(get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk)))
                 '수정된 행 위치로 이동
                 .Row = .FindRow(pk, .Rows.Fixed, .Cols(fn_hc_pk).Index, True)
@@ -193,16 +193,16 @@ Partial Public Class FormPetKind
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
 
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
             If .Rows.Count - .Rows.Fixed = 1 Then
-                Msg.exclamation(rsx.error_is_last_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.error_is_last_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
-            If Msg.Ok_cancel(format_(ws.ask_delete_data, get_row_data_str(.Item(.Row, fn_hc_name))), rsx.msgbox_title_ask_delete, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
+            If Msg.Ok_cancel(format_(Questions.ask_delete_data, get_row_data_str(.Item(.Row, fn_hc_name))), Messages.msgbox_title_ask_delete, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
                 'pk 얻기
                 Dim pk As Integer = get_row_data_int(.Item(.Row, fn_hc_pk))
 
@@ -221,7 +221,7 @@ Partial Public Class FormPetKind
                 refresh_grid_haircolor(pk_kind)
                 ''' 선택행 기억/재설정
                 W.SelectNearRow(current_pos, c1fg_haircolor)
-                W.ShowNotice(rsx.noti_delete_ok, Me)
+                W.ShowNotice(Messages.noti_delete_ok, Me)
                 _need_refresh = True
             End If
         End With
@@ -264,7 +264,7 @@ Partial Public Class FormPetKind
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
             Dim screen As New DialogPetCharacterAddEdit(dt_character, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)))
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_add_ok, Me)
+                W.ShowNotice(Messages.noti_add_ok, Me)
                 ' As with hair colour, the highest key in the whole table is taken as the row just
                 ' added.
                 Dim last_add_index As Integer = get_row_data_int(dt_character.Select(Nothing, bia_p_pk & " desc")(0).Item(bia_p_pk))
@@ -284,7 +284,7 @@ Partial Public Class FormPetKind
 
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
@@ -294,7 +294,7 @@ Partial Public Class FormPetKind
             Dim row As DataRow = rows(0)
             Dim screen As New DialogPetCharacterAddEdit(dt_character, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)), row)
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_edit_ok, Me)
+                W.ShowNotice(Messages.noti_edit_ok, Me)
                 refresh_grid_character(get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk)))
                 '수정된 행 위치로 이동
                 .Row = .FindRow(pk, .Rows.Fixed, .Cols(fn_character_pk).Index, True)
@@ -312,16 +312,16 @@ Partial Public Class FormPetKind
 
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
             If .Rows.Count - .Rows.Fixed = 1 Then
-                Msg.exclamation(rsx.error_is_last_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.error_is_last_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
-            If Msg.Ok_cancel(format_(ws.ask_delete_data, get_row_data_str(.Item(.Row, fn_character_name))), rsx.msgbox_title_ask_delete, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
+            If Msg.Ok_cancel(format_(Questions.ask_delete_data, get_row_data_str(.Item(.Row, fn_character_name))), Messages.msgbox_title_ask_delete, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
                 'pk 얻기
                 Dim pk As Integer = get_row_data_int(.Item(.Row, fn_character_pk))
 
@@ -340,7 +340,7 @@ Partial Public Class FormPetKind
                 refresh_grid_character(pk_kind)
                 ''' 선택행 기억/재설정
                 W.SelectNearRow(current_pos, c1fg_character)
-                W.ShowNotice(rsx.noti_delete_ok, Me)
+                W.ShowNotice(Messages.noti_delete_ok, Me)
                 _need_refresh = True
             End If
         End With
@@ -385,7 +385,7 @@ Partial Public Class FormPetKind
             Dim pk_kind As Integer = get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_pk))
             Dim screen As New DialogPetBuildAddEdit(dt_build, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)))
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_add_ok, Me)
+                W.ShowNotice(Messages.noti_add_ok, Me)
                 ' Here bia_pn is the key, so the newest build is the one with the largest bia_pn
                 ' in the whole table.
                 Dim last_add_index As Integer = get_row_data_int(dt_build.Select(Nothing, bia_pn & " desc")(0).Item(bia_pn))
@@ -407,7 +407,7 @@ Partial Public Class FormPetKind
 
 
             If .Row < .Rows.Fixed Then
-                Msg.exclamation(rsx.noti_select_to_edit_row, rsx.msgbox_title_warning)
+                Msg.exclamation(Messages.noti_select_to_edit_row, Messages.msgbox_title_warning)
                 Exit Sub
             End If
 
@@ -417,7 +417,7 @@ Partial Public Class FormPetKind
             Dim row As DataRow = rows(0)
             Dim screen As New DialogPetBuildAddEdit(dt_build, pk_kind, get_row_data_int(c1fg_kind.Item(c1fg_kind.Row, fn_kind_index)), row)
             If screen.ShowDialog(Me) = DialogResult.OK Then
-                W.ShowNotice(rsx.noti_edit_ok, Me)
+                W.ShowNotice(Messages.noti_edit_ok, Me)
                 refresh_grid_build(pk_kind)
                 '수정된 행 위치로 이동
                 .Row = .FindRow(pk, .Rows.Fixed, .Cols(fn_build_pk).Index, True)

@@ -230,7 +230,7 @@ Partial Public Class FormPetKind
             '--- データ取得 ---
             Dim Data As DataRow()
             ' Only breeds of the chosen kind are listed, in C_FLD_PET_BREED_NO order.
-            Data = dtBreed.Select(SQLite.W(Common.W_PET_IKI, Common.C2I(iki)), Common.C_FLD_PET_BREED_NO)
+            Data = dtBreed.Select(SQLite.EqualTo(Common.W_PET_IKI, Common.C2I(iki)), Common.C_FLD_PET_BREED_NO)
 
 
             For Each dr As DataRow In Data

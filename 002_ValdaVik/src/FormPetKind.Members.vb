@@ -31,7 +31,7 @@ Partial Class FormPetKind
         End Property
     End Class
 
-    Private NotInheritable Class rsx
+    Private NotInheritable Class Messages
         Friend Shared ReadOnly Property noti_select_to_edit_row() As String
             Get
                 Return "対象の行を選択してください。"
@@ -69,7 +69,7 @@ Partial Class FormPetKind
         End Property
     End Class
 
-    Private NotInheritable Class ws
+    Private NotInheritable Class Questions
         Friend Shared ReadOnly Property ask_delete_data() As String
             Get
                 Return "「{0}」を削除してもよろしいですか？"
@@ -281,7 +281,7 @@ Partial Class FormPetKind
         ''' <summary>
         ''' 等値条件 (列 = 値)
         ''' </summary>
-        Friend Shared Function W(ByVal column As String, ByVal value As Integer) As String
+        Friend Shared Function EqualTo(ByVal column As String, ByVal value As Integer) As String
             Return column & " = " & CStr(value)
         End Function
     End Class
