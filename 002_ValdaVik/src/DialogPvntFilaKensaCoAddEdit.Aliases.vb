@@ -4,8 +4,8 @@ Partial Public Class DialogPvntFilaKensaCoAddEdit
     ''' <summary>
     ''' 文言と列名
     ''' </summary>
-    Private NotInheritable Class P
-        Friend NotInheritable Class 错
+    Private NotInheritable Class Consts
+        Friend NotInheritable Class Caption
             Friend Shared ReadOnly 不良検査会社追加 As String = "検査会社の新規登録"
             Friend Shared ReadOnly 不良検査会社編集 As String = "検査会社の編集"
             Friend Shared ReadOnly 上書き As String = "変更"

@@ -31,15 +31,15 @@ Public Class DialogPvntFilaKensaCoAddEdit
         tbx_comment.ImeMode = ImeMode.Hiragana
 
         If row_edit Is Nothing Then
-            Me.Text = P.错.不良検査会社追加
+            Me.Text = Consts.Caption.不良検査会社追加
             btn_ok.Text = "確定(&O)"
         Else
-            Me.Text = P.错.不良検査会社編集
-            btn_ok.Text = P.错.上書き
+            Me.Text = Consts.Caption.不良検査会社編集
+            btn_ok.Text = Consts.Caption.上書き
 
             ' Both columns must hold strings here, since CStr throws on DBNull.
-            tbx_name.Text = CStr(row_edit(P.DB.不良検査会社.名称))
-            tbx_comment.Text = CStr(row_edit(P.DB.不良検査会社.コメント))
+            tbx_name.Text = CStr(row_edit(Consts.DB.不良検査会社.名称))
+            tbx_comment.Text = CStr(row_edit(Consts.DB.不良検査会社.コメント))
         End If
     End Sub
 
@@ -48,15 +48,15 @@ Public Class DialogPvntFilaKensaCoAddEdit
         If row_edit Is Nothing Then
             Dim row_new As DataRow = dt_fila_kensa_co.NewRow()
             ' -1 marks the row as added.
-            row_new(P.DB.比較無視フィールド.DB操作) = -1
-            row_new(P.DB.不良検査会社.名称) = tbx_name.Text
-            row_new(P.DB.不良検査会社.コメント) = tbx_comment.Text
+            row_new(Consts.DB.比較無視フィールド.DB操作) = -1
+            row_new(Consts.DB.不良検査会社.名称) = tbx_name.Text
+            row_new(Consts.DB.不良検査会社.コメント) = tbx_comment.Text
             ' Numbered after the last row: with 3 rows in the table the new row gets 4.
-            row_new(P.DB.比較無視フィールド.管理値) = dt_fila_kensa_co.Rows.Count + 1
+            row_new(Consts.DB.比較無視フィールド.管理値) = dt_fila_kensa_co.Rows.Count + 1
             dt_fila_kensa_co.Rows.Add(row_new)
         Else
-            row_edit(P.DB.不良検査会社.名称) = tbx_name.Text
-            row_edit(P.DB.不良検査会社.コメント) = tbx_comment.Text
+            row_edit(Consts.DB.不良検査会社.名称) = tbx_name.Text
+            row_edit(Consts.DB.不良検査会社.コメント) = tbx_comment.Text
         End If
 
         ' Setting DialogResult closes the modal dialog; the table has already been changed by
