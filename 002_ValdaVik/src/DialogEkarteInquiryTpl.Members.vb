@@ -1,4 +1,4 @@
-' DialogEkarteInquiryTpl: the SQL pieces and column names (RS) and the messages (Ea) its pieces use, Util hands on to W.CommonModule
+' DialogEkarteInquiryTpl: the SQL pieces and column names (RS) and the messages (Messages) its pieces use, Util hands on to W.CommonModule
 ' and W.ad, and the delete SQL of the templates.
 Partial Public Class DialogEkarteInquiryTpl
     Private NotInheritable Class RS
@@ -113,7 +113,7 @@ Partial Public Class DialogEkarteInquiryTpl
             End Get
         End Property
     End Class
-    Private NotInheritable Class Ea
+    Private NotInheritable Class Messages
         Friend Shared ReadOnly Property AttentionCapital() As String
             Get
                 Return "注意"

@@ -54,7 +54,7 @@ Partial Public Class DialogEkarteInquiryTpl
 
 
         '確認メッセージ
-        If MessageBox.Show(Ea.UpdateConfirmation, Ea.OKCancel, _
+        If MessageBox.Show(Messages.UpdateConfirmation, Messages.OKCancel, _
                            MessageBoxButtons.YesNo, _
                            MessageBoxIcon.Information, _
                            MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
@@ -77,7 +77,7 @@ Partial Public Class DialogEkarteInquiryTpl
     Private Sub btn_cancel_Click(sender As Object, e As System.EventArgs) Handles btn_cancel.Click
         Util.CommonFunc.EraseNotice()
         '確認メッセージ
-        If isModified AndAlso MessageBox.Show(Ea.SecondryCloseConfirmation, Ea.CancelSubmit, _
+        If isModified AndAlso MessageBox.Show(Messages.SecondryCloseConfirmation, Messages.CancelSubmit, _
                            MessageBoxButtons.YesNo, _
                            MessageBoxIcon.Information, _
                            MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
@@ -147,7 +147,7 @@ Partial Public Class DialogEkarteInquiryTpl
 
                 '最終行にカーソルを移す
                 .Row = .Rows.Count - 1
-                Util.CommonFunc.ShowNotice(Ea.NemRegisterCompleted, Me)
+                Util.CommonFunc.ShowNotice(Messages.NemRegisterCompleted, Me)
 
                 '2次クローズの確認メッセージ表示制御
                 isModified = True
@@ -167,7 +167,7 @@ Partial Public Class DialogEkarteInquiryTpl
         With c1fg_title
 
             If .Row < .Rows.Fixed Then
-                MessageBox.Show(Ea.EditTargetSelectionMessage, Ea.CheckSelection, _
+                MessageBox.Show(Messages.EditTargetSelectionMessage, Messages.CheckSelection, _
                                 MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -186,7 +186,7 @@ Partial Public Class DialogEkarteInquiryTpl
 
                 '編集した行にカーソルを移す
                 .Row = .FindRow(dr.Item(RS.CBnrItbTCol), .Rows.Fixed, .Cols(RS.CBnrItbTCol).Index, True)
-                Util.CommonFunc.ShowNotice(Ea.NemUpdateCompleted, Me)
+                Util.CommonFunc.ShowNotice(Messages.NemUpdateCompleted, Me)
 
                 '2次クローズの確認メッセージ表示制御
                 isModified = True
@@ -201,13 +201,13 @@ Partial Public Class DialogEkarteInquiryTpl
         'メッセージ表示(ＯＫ)
         With c1fg_title
             If .Row < .Rows.Fixed Then
-                MessageBox.Show(Ea.EditTargetSelectionMessage, Ea.CheckDeleteSelection, _
+                MessageBox.Show(Messages.EditTargetSelectionMessage, Messages.CheckDeleteSelection, _
                                 MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
             ' The title is read before the row is removed, because both messages need it.
             Dim DeleteItem As String = CStr(.Item(.Row, RS.CGridNameCol))
-            Dim result = MessageBox.Show(Ea.DeletePane1 & DeleteItem & Ea.DeletePane2, Ea.ConfirmDelete, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
+            Dim result = MessageBox.Show(Messages.DeletePane1 & DeleteItem & Messages.DeletePane2, Messages.ConfirmDelete, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
 
             If result = Windows.Forms.DialogResult.OK Then
 
@@ -215,11 +215,11 @@ Partial Public Class DialogEkarteInquiryTpl
                 Dim selectKey As String = RS.CBnrItbTCol
                 ' The sort number is the key here, so it must match exactly one table row; with no
                 ' match, (0) throws.
-                Dim targetRow As DataRow = dtTpl.Select(selectKey & Ea.OperatorEqual & CStr(CInt(.Item(.Row, selectKey))))(0)
+                Dim targetRow As DataRow = dtTpl.Select(selectKey & Messages.OperatorEqual & CStr(CInt(.Item(.Row, selectKey))))(0)
                 dtTpl.Rows.Remove(targetRow)
 
                 'ソート番号の書き直し処理
-                Dim bfTRows() As DataRow = dtTpl.Select(Nothing, selectKey & Ea.OrderAsc)
+                Dim bfTRows() As DataRow = dtTpl.Select(Nothing, selectKey & Messages.OrderAsc)
 
                 ' Renumbers the remaining rows from 1 without gaps. Example: 1,2,3,4 with 2
                 ' deleted gives 1,3,4, which becomes 1,2,3.
@@ -238,7 +238,7 @@ Partial Public Class DialogEkarteInquiryTpl
                 Util.CommonFunc.SelectNearRow(row, c1fg_title)
 
                 '完了メッセージ
-                Util.CommonFunc.ShowNotice(Ea.DeletePane1 & DeleteItem & Ea.DeleteCompleted, Me)
+                Util.CommonFunc.ShowNotice(Messages.DeletePane1 & DeleteItem & Messages.DeleteCompleted, Me)
                 '2次クローズの確認メッセージ表示制御
                 isModified = True
             End If
@@ -289,7 +289,7 @@ Partial Public Class DialogEkarteInquiryTpl
             ' Finds the table row by its old negative number and gives it the new position.
             ' Example: 1,2,3 become -1,-2,-3; after dragging the last row to the top the grid
             ' reads -3,-1,-2, so -3 becomes 1, -1 becomes 2 and -2 becomes 3.
-            dtTpl.Select(col & Ea.OperatorEqual & CStr(get_otid))(0).Item(col) = 1 + i - c1fg.Rows.Fixed
+            dtTpl.Select(col & Messages.OperatorEqual & CStr(get_otid))(0).Item(col) = 1 + i - c1fg.Rows.Fixed
 
         Next
     End Sub
@@ -352,7 +352,7 @@ Partial Public Class DialogEkarteInquiryTpl
             msPgmTpl = True
 
         Catch ex As Exception
-            MessageBox.Show(Ea.DemagedData & ex.Message, Ea.AttentionCapital, _
+            MessageBox.Show(Messages.DemagedData & ex.Message, Messages.AttentionCapital, _
                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             'エラー時
             msPgmTpl = False
