@@ -172,16 +172,16 @@ Partial Public Class DialogPvntAntibodyExam
                 cmd.Transaction = dc.BeginTransaction()
 
                 ' The four statements run in this fixed order inside one transaction.
-                cmd.CommandText = M()
+                cmd.CommandText = GetVitminString()
                 cmd.ExecuteNonQuery()
 
-                cmd.CommandText = bat()
+                cmd.CommandText = GetAbtstring()
                 cmd.ExecuteNonQuery()
 
                 cmd.CommandText = GetVacchkAbtstring()
                 cmd.ExecuteNonQuery()
 
-                cmd.CommandText = bau()
+                cmd.CommandText = getAppend()
                 cmd.ExecuteNonQuery()
 
                 cmd.Transaction.Commit()
@@ -207,8 +207,8 @@ Partial Public Class DialogPvntAntibodyExam
         Global.W.CommonModule.EraseNotice()
 
         '変更があった場合、確認メッセージを表示する
-        If hr = True Then
-            ' The confirmation is only shown when hr is True; otherwise Cancel closes at once. Yes
+        If HasChanges = True Then
+            ' The confirmation is only shown when HasChanges is True; otherwise Cancel closes at once. Yes
             ' falls through to close, and any other answer keeps the dialog open.
             If MessageBox.Show(CANCEL_CONFIRM, ERR_MSG, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             Else
@@ -235,12 +235,12 @@ Partial Public Class DialogPvntAntibodyExam
         ' Rows.Fixed is the index of the first data row, so the cursor is put back on the first
         ' row after the grid is refilled.
         c1fg_abt.Row = c1fg_abt.Rows.Fixed
-        hv(0, filter)
+        setRyokinName(0, filter)
 
         Me.lbl_vacchk_cap.Text = ABT_VACCHK_CAP & filter & ABT_CAP_END
-        D(filter)
+        DispVacchkInfo(filter)
         c1fg_vacchk.Row = c1fg_vacchk.Rows.Fixed
-        hv(1, filter)
+        setRyokinName(1, filter)
 
     End Sub
 

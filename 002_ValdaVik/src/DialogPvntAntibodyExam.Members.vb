@@ -120,46 +120,8 @@ Partial Public Class DialogPvntAntibodyExam
     End Enum
 
 #End Region
-    ''' <summary>
-    ''' 変更があったか (各一覧で編集すると True)
-    ''' </summary>
-    Private ReadOnly Property hr As Boolean
-        Get
-            Return HasChanges
-        End Get
-    End Property
-
-#Region "OK で実行するSQL (読み込んだ順のテーブル)"
-
-    Private Function M() As String
-        Return GetVitminString()
-    End Function
-
-    Private Function bat() As String
-        Return GetAbtstring()
-    End Function
-
-    Private Function bau() As String
-        Return getAppend()
-    End Function
-
-#End Region
 
 #Region "動物区分の表示"
-
-    ''' <summary>
-    ''' 動物区分の抗体価チェック一覧
-    ''' </summary>
-    Private Sub D(ByVal filter As String)
-        DispVacchkInfo(filter)
-    End Sub
-
-    ''' <summary>
-    ''' 動物区分の料金番号 (0: 抗体検査, 1: 抗体価チェック)
-    ''' </summary>
-    Private Sub hv(ByVal gyoNumber As Integer, ByVal filter As String)
-        setRyokinName(gyoNumber, filter)
-    End Sub
 
     ''' <summary>
     ''' 読み込んだマスタを各一覧の作業用テーブルにする
