@@ -6,25 +6,6 @@ Partial Public Class DialogPvntAntibodyExam
 
 #Region "Field"
 
-    'PvntAbtで使用するオリジナルのDataTable
-    Private DtExmkdOriginal As DataTable
-
-    'PvntExam(血液検査情報)で使用するオリジナルのDataTable
-    Private ExaminfoOriginal As DataTable
-
-    'Vacchkで使用するオリジナルのDataTable
-    Private VacchkOriginal As DataTable
-
-    '抗体検査マスタで使用するオリジナルのDataTable
-    Private AbtMasterOriginal As DataTable
-
-    Private cs_abt_mark_1 As C1.Win.C1FlexGrid.CellStyle
-    Private cs_abt_mark_2 As C1.Win.C1FlexGrid.CellStyle
-    Private cs_abt_mark_3 As C1.Win.C1FlexGrid.CellStyle
-    Private cs_vacchk_mark_1 As C1.Win.C1FlexGrid.CellStyle
-    Private cs_vacchk_mark_2 As C1.Win.C1FlexGrid.CellStyle
-    Private cs_vacchk_mark_3 As C1.Win.C1FlexGrid.CellStyle
-
     'データ変更がある場合=True
     Private HasChanges As Boolean
 

@@ -29,7 +29,7 @@ Partial Public Class DialogPvntAntibodyExam
                 Dim petKind As String = getSafeStringVal(cbbx_pet_kind)
                 ' Index 0 throws when no row matches the row number and animal kind, and the empty
                 ' Catch then drops the entry.
-                Dim res As DataRow = CheckRows(hs, CStr(W.ap.bfx()) & CStr(gyoNo) & CStr(W.ap.bfy()) & petKind & CStr(W.ap.bcr()))(0)
+                Dim res As DataRow = CheckRows(AbtMasterOriginal, CStr(W.ap.bfx()) & CStr(gyoNo) & CStr(W.ap.bfy()) & petKind & CStr(W.ap.bcr()))(0)
                 SetSafeString(res, CStr(W.ap.bfz()), ryokinNo)
 
             Catch ex As Exception
@@ -40,7 +40,7 @@ Partial Public Class DialogPvntAntibodyExam
     Private Function getAppend() As String
         Dim sb As New StringBuilder
         Try
-            For Each row As DataRow In hs.Rows
+            For Each row As DataRow In AbtMasterOriginal.Rows
                 Dim gyoNo As Integer = CInt(row(CStr(W.ap.bga())))
                 Dim ryokinName As String
                 ' An empty fee falls back to fixed text so every row still produces a full block.
@@ -76,7 +76,7 @@ Partial Public Class DialogPvntAntibodyExam
                     Return
             End Select
 
-            Dim res As Object = CheckRows(hs, CStr(W.ap.bfx()) & CStr(gyoNumber) & CStr(W.ap.bfy()) & valueData & CStr(W.ap.bcr()))(0)(CStr(W.ap.bfz()))
+            Dim res As Object = CheckRows(AbtMasterOriginal, CStr(W.ap.bfx()) & CStr(gyoNumber) & CStr(W.ap.bfy()) & valueData & CStr(W.ap.bcr()))(0)(CStr(W.ap.bfz()))
             ' DBNull leaves the name empty, which clears the text box.
             If Not IsDBNull(res) Then
                 ryokinName = res

@@ -12,19 +12,23 @@ Partial Public Class DialogPvntAntibodyExam
 #End Region
 
 #Region "変数定義"
-    Private hk As New DataTable
+    'PvntAbtで使用するオリジナルのDataTable
+    Private DtExmkdOriginal As New DataTable
 #Region "Style"
-    Private hl As C1.Win.C1FlexGrid.CellStyle
-    Private hm As C1.Win.C1FlexGrid.CellStyle
-    Private hn As C1.Win.C1FlexGrid.CellStyle
-    Private ho As C1.Win.C1FlexGrid.CellStyle
-    Private hp As C1.Win.C1FlexGrid.CellStyle
-    Private hq As C1.Win.C1FlexGrid.CellStyle
+    Private cs_vacchk_mark_1 As C1.Win.C1FlexGrid.CellStyle
+    Private cs_vacchk_mark_2 As C1.Win.C1FlexGrid.CellStyle
+    Private cs_vacchk_mark_3 As C1.Win.C1FlexGrid.CellStyle
+    Private cs_abt_mark_1 As C1.Win.C1FlexGrid.CellStyle
+    Private cs_abt_mark_2 As C1.Win.C1FlexGrid.CellStyle
+    Private cs_abt_mark_3 As C1.Win.C1FlexGrid.CellStyle
 #End Region
 
-    Private hs As New DataTable
-    Private ht As New DataTable
-    Private hu As New DataTable
+    '抗体検査マスタで使用するオリジナルのDataTable
+    Private AbtMasterOriginal As New DataTable
+    'PvntExam(血液検査情報)で使用するオリジナルのDataTable
+    Private ExaminfoOriginal As New DataTable
+    'Vacchkで使用するオリジナルのDataTable
+    Private VacchkOriginal As New DataTable
 
 #End Region
 
@@ -55,13 +59,13 @@ Partial Public Class DialogPvntAntibodyExam
                 ' DataTable.Load reads to the end and closes the reader, so the same command can
                 ' run the next query on this connection. The tables must already exist here, and
                 ' loading again would add rows to the existing ones.
-                hk.Load(cmd.ExecuteReader())
+                DtExmkdOriginal.Load(cmd.ExecuteReader())
                 cmd.CommandText = CStr(Global.W.ap.bcw()) & Global.W.ad.a & CStr(Global.W.ap.bcv())
-                ht.Load(cmd.ExecuteReader())
+                ExaminfoOriginal.Load(cmd.ExecuteReader())
                 cmd.CommandText = CStr(Global.W.ap.bcw()) & Global.W.ad.F & CStr(Global.W.ap.bcv())
-                hu.Load(cmd.ExecuteReader())
+                VacchkOriginal.Load(cmd.ExecuteReader())
                 cmd.CommandText = CStr(Global.W.ap.bcw()) & Global.W.ad.s & CStr(Global.W.ap.bcv())
-                hs.Load(cmd.ExecuteReader())
+                AbtMasterOriginal.Load(cmd.ExecuteReader())
             End Using
 
         Catch ex As Exception
@@ -87,16 +91,16 @@ Partial Public Class DialogPvntAntibodyExam
 
         'スタイル設定
         'オレンジ
-        ho = c1fg_abt_result.Styles.Add(GRID_STYLE_ORANGE)
-        ho.BackColor = Color.FromArgb(250, 192, 143)
+        cs_abt_mark_1 = c1fg_abt_result.Styles.Add(GRID_STYLE_ORANGE)
+        cs_abt_mark_1.BackColor = Color.FromArgb(250, 192, 143)
 
         '黄色
-        hp = c1fg_abt_result.Styles.Add(GRID_STYLE_YELLOW)
-        hp.BackColor = Color.FromArgb(255, 255, 0)
+        cs_abt_mark_2 = c1fg_abt_result.Styles.Add(GRID_STYLE_YELLOW)
+        cs_abt_mark_2.BackColor = Color.FromArgb(255, 255, 0)
 
         '青
-        hq = c1fg_abt_result.Styles.Add(GRID_STYLE_BLUE)
-        hq.BackColor = Color.FromArgb(198, 217, 240)
+        cs_abt_mark_3 = c1fg_abt_result.Styles.Add(GRID_STYLE_BLUE)
+        cs_abt_mark_3.BackColor = Color.FromArgb(198, 217, 240)
 
         'テキストボックス色設定(料金番号)
         AddHandler tbx_abt_ryokin_no.Enter, AddressOf Global.W.CommonModule.ChangeControlBackColor_Enter
@@ -122,16 +126,16 @@ Partial Public Class DialogPvntAntibodyExam
 
         'スタイル設定
         'オレンジ
-        hl = c1fg_vacchk.Styles.Add(GRID_STYLE_ORANGE)
-        hl.BackColor = Color.FromArgb(250, 192, 143)
+        cs_vacchk_mark_1 = c1fg_vacchk.Styles.Add(GRID_STYLE_ORANGE)
+        cs_vacchk_mark_1.BackColor = Color.FromArgb(250, 192, 143)
 
         '黄色
-        hm = c1fg_vacchk.Styles.Add(GRID_STYLE_YELLOW)
-        hm.BackColor = Color.FromArgb(255, 255, 0)
+        cs_vacchk_mark_2 = c1fg_vacchk.Styles.Add(GRID_STYLE_YELLOW)
+        cs_vacchk_mark_2.BackColor = Color.FromArgb(255, 255, 0)
 
         '青
-        hn = c1fg_vacchk.Styles.Add(GRID_STYLE_BLUE)
-        hn.BackColor = Color.FromArgb(198, 217, 240)
+        cs_vacchk_mark_3 = c1fg_vacchk.Styles.Add(GRID_STYLE_BLUE)
+        cs_vacchk_mark_3.BackColor = Color.FromArgb(198, 217, 240)
 
         'テキストボックス色設定(料金番号)
         AddHandler tbx_vacchk_ryokin_no.Enter, AddressOf Global.W.CommonModule.ChangeControlBackColor_Enter
@@ -139,8 +143,6 @@ Partial Public Class DialogPvntAntibodyExam
         AddHandler tbx_vacchk_ryokin_no.KeyPress, AddressOf Global.W.CommonModule.InputControlNumeric
         tbx_vacchk_ryokin_no.ImeMode = Windows.Forms.ImeMode.Disable
         tbx_vacchk_ryokin_no.Text = ""
-
-        Call SetOriginalTables()
     End Sub
 
 #End Region

@@ -1,5 +1,5 @@
 ' DialogPvntAntibodyExam: the members its pieces call: column names, messages and SQL pieces, grid
-' styles and kinds, the lists' working tables, the fee lookup, value helpers and disposal.
+' styles and kinds, the fee lookup, value helpers and disposal.
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntAntibodyExam
@@ -123,21 +123,6 @@ Partial Public Class DialogPvntAntibodyExam
 
 #Region "動物区分の表示"
 
-    ''' <summary>
-    ''' 読み込んだマスタを各一覧の作業用テーブルにする
-    ''' </summary>
-    Private Sub SetOriginalTables()
-        DtExmkdOriginal = hk
-        ExaminfoOriginal = ht
-        VacchkOriginal = hu
-        AbtMasterOriginal = hs
-        cs_abt_mark_1 = ho
-        cs_abt_mark_2 = hp
-        cs_abt_mark_3 = hq
-        cs_vacchk_mark_1 = hl
-        cs_vacchk_mark_2 = hm
-        cs_vacchk_mark_3 = hn
-    End Sub
 
 #End Region
 
