@@ -1,4 +1,4 @@
-' DialogPvntFilaMonth: the SQL, column names and texts it uses, the connection, and the month
+' DialogPvntFilaMonth: the SQL, column names and texts it uses, and the month
 ' check boxes' handler that shows the next month.
 Partial Public Class DialogPvntFilaMonth
 
@@ -35,15 +35,6 @@ Partial Public Class DialogPvntFilaMonth
     Private Shared ReadOnly usrsql_10 As String = "month_10"
     Private Shared ReadOnly usrsql_11 As String = "month_11"
     Private Shared ReadOnly usrsql_12 As String = "month_12"
-
-    ''' <summary>
-    ''' 接続文字列
-    ''' </summary>
-    Private Shared ReadOnly Property Df As String
-        Get
-            Return W.ClsConst.CONN_STR_1
-        End Get
-    End Property
 
     ''' <summary>
     ''' 月のチェックが変更された: 今月の次から見て最初にチェックされた月を次回として表示する

@@ -23,7 +23,7 @@ Partial Public Class DialogPvntFilaMonth
 
     Private Sub DialogPvntFilaMonth_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim cmd As SqlDataAdapter
-        cmd = New SqlDataAdapter(qrystr & MST_PVNT_PRT_FILA_MONTH, Df)
+        cmd = New SqlDataAdapter(qrystr & MST_PVNT_PRT_FILA_MONTH, ClsConst.CONN_STR_1)
         Try
             ' If Fill throws, the adapter is still disposed, the exception leaves Load, and
             ' call_data is skipped.
@@ -51,7 +51,7 @@ Partial Public Class DialogPvntFilaMonth
                                  MessageBoxButtons.YesNo, MessageBoxIcon.Information, _
                                 MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 
-            Using vcn As New SqlConnection(Df)
+            Using vcn As New SqlConnection(ClsConst.CONN_STR_1)
                 vcn.Open()
                 Dim vcmd As SqlCommand = vcn.CreateCommand
                 ' Each line below appends one month's column and its flag, with box n standing for

@@ -23,7 +23,7 @@ Public Class DialogPvntKyokenCo
 
     Private Sub iniDisp()
         Try
-            Dim da As New SqlClient.SqlDataAdapter(My.Resources.PvntKyokenDisp & DB.MST_PRT_SETTING, DB.W)
+            Dim da As New SqlClient.SqlDataAdapter(My.Resources.PvntKyokenDisp & DB.MST_PRT_SETTING, ClsConst.CONN_STR_1)
             Using da
                 da.Fill(dt_prt_type)
             End Using
@@ -134,7 +134,7 @@ Public Class DialogPvntKyokenCo
         If MessageBox.Show(My.Resources.kakunin_hors, My.Resources.FORM_TITLE_cfm, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             Try
 
-                Using cn As New SqlClient.SqlConnection(DB.W)
+                Using cn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                     'DBアクセスの開始
                     cn.Open()
                     Dim updateDatas = cn.CreateCommand

@@ -8,7 +8,7 @@ Public Class FormBloodPrtSetting
     Private Sub FormBloodPrtSetting_Load(ByVal sender As System.Object, _
                                          ByVal e As System.EventArgs) Handles Me.Load
         Dim dt As DataTable = New DataTable()
-        Using da As SqlDataAdapter = New SqlDataAdapter(My.Resources.Resource600.bcw + MST_PRT_SETTING, W)
+        Using da As SqlDataAdapter = New SqlDataAdapter(My.Resources.Resource600.bcw + MST_PRT_SETTING, ClsConst.CONN_STR_1)
             da.Fill(dt)
         End Using
 
@@ -44,7 +44,7 @@ Public Class FormBloodPrtSetting
                            MessageBoxIcon.Information, _
                            MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             'SQL発行
-            Using cn As SqlConnection = New SqlConnection(W)
+            Using cn As SqlConnection = New SqlConnection(ClsConst.CONN_STR_1)
                 cn.Open()
                 Dim cmdW As SqlCommand = cn.CreateCommand()
                 cmdW.Transaction = cn.BeginTransaction()

@@ -1,5 +1,5 @@
-' FormInput: the messages, SQL and column names its pieces use, W.CommonModule's helpers, the connection
-' W.ClsConst.CONN_STR_1 and the table W.ClsConst.MST_INPUT.
+' FormInput: the messages, SQL and column names its pieces use, W.CommonModule's helpers and the table
+' W.ClsConst.MST_INPUT.
 Partial Class FormInput
 
     Private Shared ReadOnly Property MSG_ADD_NOTICE() As String
@@ -187,11 +187,6 @@ Partial Class FormInput
     End Class
 
     Private NotInheritable Class def
-        Friend Shared ReadOnly Property W() As String
-            Get
-                Return Global.W.ClsConst.CONN_STR_1
-            End Get
-        End Property
         Friend Shared ReadOnly Property MST_INPUT() As String
             Get
                 Return Global.W.ClsConst.MST_INPUT

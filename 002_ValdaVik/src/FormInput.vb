@@ -30,7 +30,7 @@ Public Class FormInput
     ''' </summary>
     Private Sub FormInput_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        Using sqlDA As New SqlClient.SqlDataAdapter(sel_sql & def.MST_INPUT, def.W)
+        Using sqlDA As New SqlClient.SqlDataAdapter(sel_sql & def.MST_INPUT, ClsConst.CONN_STR_1)
             ' If the query returns no row, every later Rows(0) access throws, starting with the
             ' grid fill below.
             sqlDA.Fill(dt_master_input)
@@ -70,7 +70,7 @@ Public Class FormInput
 
         ' 受診区分、入院区分、ケージ番号を更新する。
         Dim row_sel As DataRow = dt_master_input.Rows(0)
-        Using con As New SqlClient.SqlConnection(def.W)
+        Using con As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
             con.Open()
             Dim com As SqlClient.SqlCommand = con.CreateCommand()
 
