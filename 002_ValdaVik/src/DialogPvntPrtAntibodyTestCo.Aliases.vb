@@ -1,20 +1,11 @@
-' DialogPvntPrtAntibodyTestCo: the comment table, the connection W.ClsConst.CONN_STR_1 and W.CommonModule's grid and notice helpers under the
-' names its pieces use.
+' DialogPvntPrtAntibodyTestCo: the comment table and W.CommonModule's grid and notice helpers under the names its
+' pieces use.
 Partial Public Class DialogPvntPrtAntibodyTestCo
 
     ''' <summary>
     ''' 抗体検査コメントのテーブル
     ''' </summary>
     Private Const TestCoTable As String = "MST_PVNT_PRT_ABT_CO"
-
-    ''' <summary>
-    ''' 接続文字列
-    ''' </summary>
-    Private Shared ReadOnly Property PC As String
-        Get
-            Return W.ClsConst.CONN_STR_1
-        End Get
-    End Property
 
     ''' <summary>
     ''' 共通処理 (W.CommonModule) の別名

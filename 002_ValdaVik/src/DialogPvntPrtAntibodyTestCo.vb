@@ -13,7 +13,7 @@ Public Class DialogPvntPrtAntibodyTestCo
     Private data_modified_without_save As Boolean = False
 
     Private Sub DialogPvntPrtAntibodyTestCo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim da As New SqlDataAdapter("SELECT * FROM " & TestCoTable, PC)
+        Dim da As New SqlDataAdapter("SELECT * FROM " & TestCoTable, ClsConst.CONN_STR_1)
         Try
             da.Fill(da_abt_lists)
         Finally
@@ -206,7 +206,7 @@ Public Class DialogPvntPrtAntibodyTestCo
     Private Function saveDataToDB() As Boolean
         Dim saved As Boolean = False
         Try
-            Using PcConn As New SqlConnection(PC)
+            Using PcConn As New SqlConnection(ClsConst.CONN_STR_1)
                 PcConn.Open()
                 Dim PcCmd As SqlCommand = PcConn.CreateCommand
                 ' TRUNCATE and all INSERTs share this transaction; if any step throws, the
