@@ -168,12 +168,12 @@ Partial Public Class FormClinicData
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
         If rbtn_img_user.Checked Then
             If user_home_img_blob Is Nothing Then '未選択の場合画像を選択のメッセージを返す
-                MessageBox.Show(LM.tbx_regist_msg.Item(MessageNameList.SELECT_IMG), MessageTitle.ASK, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(MessageList.tbx_regist_msg.Item(MessageNameList.SELECT_IMG), MessageTitle.ASK, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
         End If
         ' Button2 is the default button, so pressing Enter cancels instead of saving.
-        If MessageBox.Show(LM.tbx_regist_msg.Item(MessageNameList.SET_CLINIC_INFO), MessageTitle.ASK, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
+        If MessageBox.Show(MessageList.tbx_regist_msg.Item(MessageNameList.SET_CLINIC_INFO), MessageTitle.ASK, MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.OK Then
             If RegistClinicData() Then
                 ' DialogResult is set only after a successful save, and setting it closes the
                 ' modal dialog.
@@ -198,7 +198,7 @@ Partial Public Class FormClinicData
             ' The form still opens when the table is empty, and setClinic then leaves every
             ' control at its designer value.
             If dt_clinic.Rows.Count = 0 Then
-                MessageBox.Show(LM.Item(MessageNameList.NO_CLINIC_INFO), Letters.NODATA, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(MessageList.Item(MessageNameList.NO_CLINIC_INFO), Letters.NODATA, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End Using
     End Sub
@@ -282,7 +282,7 @@ Partial Public Class FormClinicData
                 user_defined_logo = CType(imgcnv.ConvertFrom(blob_image), Image)
                 pbx_userlogo.Image = user_defined_logo
             Catch ex As Exception
-                MessageBox.Show(LM.tbx_error_msg.Item(MessageNameList.FILE_OPEN_ERROR) + vbNewLine + ex.ToString, MessageTitle.WARNING, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(MessageList.tbx_error_msg.Item(MessageNameList.FILE_OPEN_ERROR) + vbNewLine + ex.ToString, MessageTitle.WARNING, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 user_defined_logo = Nothing
                 pbx_userlogo.Image = Nothing
             End Try
@@ -344,7 +344,7 @@ Partial Public Class FormClinicData
                     If user_home_img_blob IsNot Nothing Then
                         If is_user_img_blob_changed Then
                             'is_user_img_blob_changedはユーザー定義の変更があった場合のみTrueとする
-                            If MessageBox.Show(LM.tbx_regist_msg.Item(MessageNameList.COPY_DEFAULT_HOME_IMG), MessageTitle.ASK, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                            If MessageBox.Show(MessageList.tbx_regist_msg.Item(MessageNameList.COPY_DEFAULT_HOME_IMG), MessageTitle.ASK, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                                 ' Both calls run before the UPDATE and are not undone if the
                                 ' UPDATE later fails.
                                 Call updateDoraemon()

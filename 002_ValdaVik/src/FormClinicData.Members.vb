@@ -212,9 +212,9 @@ Partial Class FormClinicData
     ''' <summary>
     ''' メッセージ一覧: 各メッセージの文言
     ''' </summary>
-    Private NotInheritable Class LM
-        Friend Shared ReadOnly tbx_regist_msg As New LM()
-        Friend Shared ReadOnly tbx_error_msg As New LM()
+    Private NotInheritable Class MessageList
+        Friend Shared ReadOnly tbx_regist_msg As New MessageList()
+        Friend Shared ReadOnly tbx_error_msg As New MessageList()
         Friend Shared Function Item(ByVal name As MessageNameList) As String
             Select Case name
                 Case MessageNameList.NO_CLINIC_INFO
