@@ -1,7 +1,7 @@
-' FormCustSetting: the setting names its pieces use.
+' FormCustSetting: the notices its pieces show.
 Partial Class FormCustSetting
 
-    Private NotInheritable Class SI
+    Private NotInheritable Class Notices
         Friend Shared ReadOnly Property cnsv_DM_USERDEF() As String
             Get
                 Return "DM（ユーザー定義）を更新しました。"

@@ -23,7 +23,7 @@ Public Class FormCustSetting
         ' Masters reload only on OK; a cancelled edit leaves the notice cleared.
         If result = Windows.Forms.DialogResult.OK Then
             W.CommonModule.Refreshad(W.ClsConst.MST_DM_USERDEF)
-            W.CommonModule.ShowNotice(SI.cnsv_DM_USERDEF, Me)
+            W.CommonModule.ShowNotice(Notices.cnsv_DM_USERDEF, Me)
         End If
     End Sub
 
@@ -40,7 +40,7 @@ Public Class FormCustSetting
             ' This dialog edits both tables, so both are reloaded.
             W.CommonModule.Refreshad(W.ClsConst.MST_CUSTTYPE)
             W.CommonModule.Refreshad(W.ClsConst.MST_NEXT_REASON)
-            W.CommonModule.ShowNotice(SI.cnsv_GROUP_CUSTTYPE_NEXTREASON, Me)
+            W.CommonModule.ShowNotice(Notices.cnsv_GROUP_CUSTTYPE_NEXTREASON, Me)
         End If
     End Sub
 End Class
