@@ -64,34 +64,9 @@ Partial Public Class FormMain
     Private Sub atb(ByVal cm As SqlClient.SqlCommand)
     End Sub
 
-    ''' <summary>検査テーブルの追加</summary>
-    Private Sub x(ByVal cm As SqlClient.SqlCommand)
-        AddExam(cm)
-    End Sub
-
-    ''' <summary>番号表示マスタの更新</summary>
-    Private Sub S(ByVal cm As SqlClient.SqlCommand)
-        UpdateExamNode(cm)
-    End Sub
-
-    ''' <summary>検査範囲の追加</summary>
-    Private Sub u(ByVal cm As SqlClient.SqlCommand)
-        AddExamRange(cm)
-    End Sub
-
-    ''' <summary>検査項目の追加</summary>
-    Private Sub y(ByVal cm As SqlClient.SqlCommand)
-        AddBlood(cm)
-    End Sub
-
-    ''' <summary>検査項目キーの追加</summary>
-    Private Sub P(ByVal cm As SqlClient.SqlCommand)
-        AddBloodKey(cm)
-    End Sub
-
     ''' <summary>BLOOD_EXAM_ITEM_MASTER(検査項目)の1項目を更新する</summary>
     ''' <param name="cm">SqlCommand</param>
-    Private Sub atc(ByVal cm As SqlClient.SqlCommand, ByVal DiagnosisExamNameID As String, ByVal PrintSeqNo As String, _
+    Private Sub UpdateExamItemMasterRow(ByVal cm As SqlClient.SqlCommand, ByVal DiagnosisExamNameID As String, ByVal PrintSeqNo As String, _
                     ByVal ExamID As String, ByVal isSend As String)
 
         ' The same update as the second and third fixes in UpdateMstBloodExamItem.

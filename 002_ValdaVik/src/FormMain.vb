@@ -656,8 +656,9 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub TableMaintenance()
 
-        ' Only the Basic, reserve label, x, S and u steps use this connection on ClsConst.CONN_STR_2. The
-        ' filaria and blood exam steps open their own connections on ClsConst.CONN_STR_1.
+        ' Only the Basic, reserve label, AddExam, UpdateExamNode and AddExamRange steps use this connection
+        ' on ClsConst.CONN_STR_2. The filaria and blood exam steps open their own connections on
+        ' ClsConst.CONN_STR_1.
         Using cn_main As New SqlClient.SqlConnection(ClsConst.CONN_STR_2)
 
             Try
@@ -681,14 +682,14 @@ Partial Public Class FormMain
                 '検査値計測項目マスタ
                 TableMainte_BLOOD_EXAM_NAME()
 
-                x(cm)
+                AddExam(cm)
 
                 '検査項目マスタ
                 TableMainte_BLOOD_EXAM_ITEM()
 
-                S(cm)
+                UpdateExamNode(cm)
 
-                u(cm)
+                AddExamRange(cm)
 
             Catch ex As Exception
 
@@ -839,15 +840,15 @@ Partial Public Class FormMain
 
         Try
             ' The three steps share one connection and command, and run in this order. An
-            ' exception in UpdateMstBloodExamItem skips y and P, and the error is swallowed with
+            ' exception in UpdateMstBloodExamItem skips AddBlood and AddBloodKey, and the error is swallowed with
             ' no message.
             Using conn As New SqlClient.SqlConnection(ClsConst.CONN_STR_1)
                 conn.Open()
                 Dim cm As SqlClient.SqlCommand = conn.CreateCommand
 
                 UpdateMstBloodExamItem(cm)
-                y(cm)
-                P(cm)
+                AddBlood(cm)
+                AddBloodKey(cm)
             End Using
 
         Catch ex As Exception
@@ -922,55 +923,55 @@ Partial Public Class FormMain
 
             End If
 
-            ' The eight atc calls always run, whatever the counts above. PrintSeqNo is ap.eec in
+            ' The eight UpdateExamItemMasterRow calls always run, whatever the counts above. PrintSeqNo is ap.eec in
             ' every case, and isSend alternates between ap.eee, ap.eeu and ap.eez per call.
             DiagnosisExamNameID = ap.eeq
             PrintSeqNo = ap.eec
             ExamID = ap.eer
             isSend = ap.eee
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.ees
             PrintSeqNo = ap.eec
             ExamID = ap.eet
             isSend = ap.eeu
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.eev
             PrintSeqNo = ap.eec
             ExamID = ap.eew
             isSend = ap.eee
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.eex
             PrintSeqNo = ap.eec
             ExamID = ap.eey
             isSend = ap.eez
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.efa
             PrintSeqNo = ap.eec
             ExamID = ap.efb
             isSend = ap.eee
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.efc
             PrintSeqNo = ap.eec
             ExamID = ap.efd
             isSend = ap.eez
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.efe
             PrintSeqNo = ap.eec
             ExamID = ap.eff
             isSend = ap.eez
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
             DiagnosisExamNameID = ap.efg
             PrintSeqNo = ap.eec
             ExamID = ap.efh
             isSend = ap.eee
-            atc(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
+            UpdateExamItemMasterRow(cm, DiagnosisExamNameID, PrintSeqNo, ExamID, isSend)
 
         Catch ex As Exception
             ' A failing statement skips the rest of this method, and TableMainte_BLOOD_EXAM_ITEM
