@@ -2,15 +2,15 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' SetControlFunction runs first because it fills both combo boxes from dy, dz and ea. All
-	''' three must be set before the form loads.
+	''' SetControlFunction runs first because it fills both combo boxes from ps_grp_master,
+	''' ps_med_type_master and row_edit. All three must be set before the form loads.
 	''' </summary>
 	Private Sub DialogPrescriptionAddEdit_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 		Call SetControlFunction()
 
-		' ea being Nothing means add mode. Otherwise the fields are filled from that row.
-		If ea Is Nothing Then
+		' row_edit being Nothing means add mode. Otherwise the fields are filled from that row.
+		If row_edit Is Nothing Then
 			'新規の場合
 
 
@@ -19,8 +19,8 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 			' In add mode the group and the medicine type both start from the same default code.
 			Dim ps_grp_type As String = mf_get(9002010, 0)
 
-			Call ec(ps_grp_type)
-			Call M(mf_get(9002010, 0))
+			Call SelectPsGrp(ps_grp_type)
+			Call SelectPsMedType(mf_get(9002010, 0))
 
 			tbx_ps_no_suffix.Text = ""
 			tbx_medicine_code.Text = ""
@@ -43,7 +43,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 
 			'編集の場合
 
-			Dim psno As String = mf_pxRow_get_String(ea, NMEPP.PS_NO)
+			Dim psno As String = mf_pxRow_get_String(row_edit, NMEPP.PS_NO)
 
 			Dim ps_kubun As String = mf_MoveInteger(psno, 0, 2)
 			Dim ps_grp As String = mf_MoveInteger(psno, 2, 2)
@@ -56,32 +56,32 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 				lbl_warn_invalid.Visible = True
 			End If
 
-			Call ec(ps_kubun)
-			Call M(ps_grp)
+			Call SelectPsGrp(ps_kubun)
+			Call SelectPsMedType(ps_grp)
 
 			' Characters at index 4 to 6 of the prescription number are the editable suffix, e.g.
 			' "0102345" gives "345". Substring throws if the stored number is shorter than 7
 			' characters.
 			tbx_ps_no_suffix.Text = psno.Substring(4, 3)
-			tbx_medicine_code.Text = mf_remove("'", mf_pxRow_get_String(ea, NMEPP.MEDICINE_CODE))
-			tbx_jan_code.Text = mf_remove("'", mf_pxRow_get_String(ea, NMEPP.JUCHUMEISAI_NUMBER))
-			tbx_medicine_name.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.MEDICINE_NAME))
-			tbx_medicine_type.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.MEDICINE_TYPE))
-			tbx_efficacy_type.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.EFFICACY_TYPE))
-			tbx_method.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.TREAT_METHOD))
-			tbx_target.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.TREAT_PART))
-			tbx_efficacy.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.TREAT_EFFECT))
-			tbx_admin_dose.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.ADMIN_AMOUNT))
+			tbx_medicine_code.Text = mf_remove("'", mf_pxRow_get_String(row_edit, NMEPP.MEDICINE_CODE))
+			tbx_jan_code.Text = mf_remove("'", mf_pxRow_get_String(row_edit, NMEPP.JUCHUMEISAI_NUMBER))
+			tbx_medicine_name.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.MEDICINE_NAME))
+			tbx_medicine_type.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.MEDICINE_TYPE))
+			tbx_efficacy_type.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.EFFICACY_TYPE))
+			tbx_method.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.TREAT_METHOD))
+			tbx_target.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.TREAT_PART))
+			tbx_efficacy.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.TREAT_EFFECT))
+			tbx_admin_dose.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.ADMIN_AMOUNT))
 			' DB_NO and TOKUREI_RYOUKIN_NO are checked for DBNull before being read as strings. A
 			' null value shows as an empty box.
-			tbx_db_no.Text = If(mf_pxRow_get(ea, NMEPP.DB_NO) Is DBNull.Value, "", mf_dbno_remove2(mf_pxRow_get_String(ea, NMEPP.DB_NO)))
-			tbx_url.Text = mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.URL))
-			tbx_ryokin_no.Text = If(mf_pxRow_get(ea, NMEPP.TOKUREI_RYOUKIN_NO) Is DBNull.Value, "", mf_remove2("'", mf_pxRow_get_String(ea, NMEPP.TOKUREI_RYOUKIN_NO)))
+			tbx_db_no.Text = If(mf_pxRow_get(row_edit, NMEPP.DB_NO) Is DBNull.Value, "", mf_dbno_remove2(mf_pxRow_get_String(row_edit, NMEPP.DB_NO)))
+			tbx_url.Text = mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.URL))
+			tbx_ryokin_no.Text = If(mf_pxRow_get(row_edit, NMEPP.TOKUREI_RYOUKIN_NO) Is DBNull.Value, "", mf_remove2("'", mf_pxRow_get_String(row_edit, NMEPP.TOKUREI_RYOUKIN_NO)))
 
 			' A non-zero JUCHUBANGO locks the DB number: it is shown as a label instead of the
 			' text box. This must run after tbx_db_no.Text is filled above, because the label
 			' copies that text.
-			If mf_IsEmpty(mf_remove_zero(mf_pxRow_get_String(ea, NMEPP.JUCHUBANGO))) = False Then
+			If mf_IsEmpty(mf_remove_zero(mf_pxRow_get_String(row_edit, NMEPP.JUCHUBANGO))) = False Then
 				lbl_db_no.Text = mf_type_input_get_string(tbx_db_no)
 				lbl_db_no.Visible = True
 				tbx_db_no.Visible = False
@@ -235,7 +235,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 			' Single quotes are doubled so the code cannot break the Select filter. A null code is
 			' treated as an empty string. This returns "" when nothing matches or the lookup
 			' throws.
-			Dim x() As DataRow = dy.Select(mf_reconst(NMLBG.BUNRUI_CODE.name & "='{0}' {1}", If(str, "").Replace("'", "''"), symSQL_eq))
+			Dim x() As DataRow = ps_grp_master.Select(mf_reconst(NMLBG.BUNRUI_CODE.name & "='{0}' {1}", If(str, "").Replace("'", "''"), symSQL_eq))
 
 			If x.Length > 0 Then
 				ret = mf_pxRow_get_String(x(0), NMLBG.BUNRUI_NAME)
@@ -256,8 +256,8 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 
 		Try
 
-			' Same lookup as GetPsGrpName, but against the medicine-type table dz.
-			Dim x() As DataRow = dz.Select(mf_reconst(NMLBG.BUNRUI_CODE.name & "='{0}' {1}", If(str, "").Replace("'", "''"), symSQL_eq))
+			' Same lookup as GetPsGrpName, but against the medicine-type table ps_med_type_master.
+			Dim x() As DataRow = ps_med_type_master.Select(mf_reconst(NMLBG.BUNRUI_CODE.name & "='{0}' {1}", If(str, "").Replace("'", "''"), symSQL_eq))
 
 			If x.Length > 0 Then
 				ret = mf_pxRow_get_String(x(0), NMLBG.BUNRUI_NAME)
@@ -277,7 +277,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 		' The current group code is read from the prefix label, not from the combo box.
 		Dim code As String = mf_MoveInteger(lbl_ps_no_prefix.Text, 0, 2)
 
-		Dim dlg As New DialogEkartePsGrpTypeEdit(DialogEkartePsGrpTypeEdit.DispMode.PsGrp, dy, code)
+		Dim dlg As New DialogEkartePsGrpTypeEdit(DialogEkartePsGrpTypeEdit.DispMode.PsGrp, ps_grp_master, code)
 
 		Dim ret As DialogResult = dlg.ShowDialog(Me)
 
@@ -314,7 +314,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 		' The medicine-type code is read from the prefix label, after the group code.
 		Dim code As String = mf_MoveInteger(lbl_ps_no_prefix.Text, 2, 2)
 
-		Dim dlg As New DialogEkartePsGrpTypeEdit(DialogEkartePsGrpTypeEdit.DispMode.PsMedType, dz, code)
+		Dim dlg As New DialogEkartePsGrpTypeEdit(DialogEkartePsGrpTypeEdit.DispMode.PsMedType, ps_med_type_master, code)
 
 		Dim ret As DialogResult = dlg.ShowDialog(Me)
 
@@ -322,7 +322,7 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 
 			lbl_ps_med_type.Text = mf_get(9002011, code, GetPsMedTypeName(code))		'分類項目:{0} {1}
 
-			Call bas(code)
+			Call RebuildPsMedTypeItems(code)
 
 			Dim idx As Integer = 0
 
@@ -349,13 +349,13 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 			cbbx_ps_grp.Items.Clear()
 
 			Dim str As String = ""
-			If ea Is Nothing Then
+			If row_edit Is Nothing Then
 				str = mf_get(9002010, 0)		'***フォールバック***
 			Else
-				str = mf_MoveInteger(mf_pxRow_get_String(ea, NMEPP.PS_NO), 0, 2)
+				str = mf_MoveInteger(mf_pxRow_get_String(row_edit, NMEPP.PS_NO), 0, 2)
 			End If
 
-			For Each row As DataRow In dy.Rows
+			For Each row As DataRow In ps_grp_master.Rows
 
 				Dim bunruikomoku_bunrui_kubun As String = mf_pxRow_get_String_Trim(row, NMLBG.BUNRUIKOMOKU_BUNRUI_KUBUN)		'１．処方グループ
 				Dim disp_range As String = mf_pxRow_get_String(row, NMLBG.DISP_RANGE)
@@ -382,13 +382,13 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 
 			Dim tmp As String = ""
 
-			If ea Is Nothing Then
+			If row_edit Is Nothing Then
 				tmp = mf_get(9002010, 0)		'***フォールバック***
 			Else
-				tmp = mf_MoveInteger(mf_pxRow_get_String(ea, NMEPP.PS_NO), 0, 2)
+				tmp = mf_MoveInteger(mf_pxRow_get_String(row_edit, NMEPP.PS_NO), 0, 2)
 			End If
 
-			For Each row As DataRow In dy.Rows
+			For Each row As DataRow In ps_grp_master.Rows
 
 				Dim bunruikomoku_bunrui_kubun As String = mf_pxRow_get_String_Trim(row, NMLBG.BUNRUIKOMOKU_BUNRUI_KUBUN)		'１．処方グループ
 				Dim disp_range As String = mf_pxRow_get_String(row, NMLBG.DISP_RANGE)
@@ -413,15 +413,15 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 			cbbx_ps_med_type.Items.Clear()
 
 			Dim str As String = ""
-			If ea Is Nothing Then
+			If row_edit Is Nothing Then
 				str = mf_get(9002010, 0)		'***フォールバック***
 			Else
 				' The medicine type uses the next two positions of the prescription number, after
 				' the group code.
-				str = mf_MoveInteger(mf_pxRow_get_String(ea, NMEPP.PS_NO), 2, 2)
+				str = mf_MoveInteger(mf_pxRow_get_String(row_edit, NMEPP.PS_NO), 2, 2)
 			End If
 
-			For Each row As DataRow In dz.Rows
+			For Each row As DataRow In ps_med_type_master.Rows
 
 				Dim bunruikomoku_bunrui_kubun As String = mf_pxRow_get_String_Trim(row, NMLBG.BUNRUIKOMOKU_BUNRUI_KUBUN)		'１．処方グループ
 				Dim disp_range As String = mf_pxRow_get_String(row, NMLBG.DISP_RANGE)

@@ -10,15 +10,15 @@ Partial Public Class DialogEkartePrescriptionAddEdit
 
         '処方番号の重複チェック (編集中の行は除く)
         lbl_warn_dupe.Visible = False
-        For Each row As DataRow In dx.Rows
-            If row IsNot ea AndAlso row.RowState <> DataRowState.Deleted AndAlso mf_pxRow_get_String(row, NMEPP.PS_NO) = psno Then
+        For Each row As DataRow In prescription_master.Rows
+            If row IsNot row_edit AndAlso row.RowState <> DataRowState.Deleted AndAlso mf_pxRow_get_String(row, NMEPP.PS_NO) = psno Then
                 lbl_warn_dupe.Visible = True
                 Exit Sub
             End If
         Next
 
         'Load の逆：引用符は二重にして格納する
-        Dim dr As DataRow = If(ea, dx.NewRow())
+        Dim dr As DataRow = If(row_edit, prescription_master.NewRow())
         dr(NMEPP.PS_NO.name) = psno
         dr(NMEPP.MEDICINE_CODE.name) = mf_txbx_get_String(tbx_medicine_code)
         dr(NMEPP.JUCHUMEISAI_NUMBER.name) = mf_txbx_get_String(tbx_jan_code)
@@ -32,8 +32,8 @@ Partial Public Class DialogEkartePrescriptionAddEdit
         dr(NMEPP.DB_NO.name) = If(tbx_db_no.Text = "", CObj(DBNull.Value), tbx_db_no.Text.Replace("'", "''"))
         dr(NMEPP.URL.name) = tbx_url.Text.Replace("'", "''")
         dr(NMEPP.TOKUREI_RYOUKIN_NO.name) = If(tbx_ryokin_no.Text = "", CObj(DBNull.Value), tbx_ryokin_no.Text)
-        If ea Is Nothing Then
-            dx.Rows.Add(dr)
+        If row_edit Is Nothing Then
+            prescription_master.Rows.Add(dr)
         End If
 
         Me.DialogResult = Windows.Forms.DialogResult.OK

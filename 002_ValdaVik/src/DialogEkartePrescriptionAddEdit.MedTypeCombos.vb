@@ -99,15 +99,15 @@ Partial Public Class DialogEkartePrescriptionAddEdit
             cbbx_ps_med_type.Items.Clear()
             Dim header_num As String = ""
 
-            If (ea Is Nothing) Then
+            If (row_edit Is Nothing) Then
                 '剤形（外用以外）の頭２ケタを取得
                 header_num = DefineConst.STR_MED_TYPE_OTHER
             Else
                 '剤形（外用）の頭２ケタを取得
-                header_num = CType(ea.Item(DefineConst.COLUMNNAME_PS_GEN_NAME), String).GetCutOffString(2, 2)
+                header_num = CType(row_edit.Item(DefineConst.COLUMNNAME_PS_GEN_NAME), String).GetCutOffString(2, 2)
             End If
 
-            For Each row As DataRow In dz.Rows
+            For Each row As DataRow In ps_med_type_master.Rows
                 Dim med_type As String = CType(row.Item(DefineConst.COLUMNNAME_RYOKIN_MED_TYPE), String)
                 Dim med_type_grp As String = CType(row.Item(DefineConst.COLUMNNAME_RYOKIN_MED_TYPE_GRP), String)
                 ' Rows with a group always appear; rows without one appear only when they match

@@ -10,19 +10,14 @@ Partial Public Class DialogEkartePrescriptionAddEdit
         End Get
     End Property
 
-    ''' <summary>InitializeComponent</summary>
-    Private Sub eb()
-        InitializeComponent()
-    End Sub
-
     ''' <summary>分類項目 (処方グループ) のコンボを指定コードに合わせる</summary>
-    Private Sub ec(ByVal code As String)
+    Private Sub SelectPsGrp(ByVal code As String)
         lbl_ps_grp.Text = mf_get(9002011, code, GetPsGrpName(code))
         switch_ps_med_type_grp_combo_item(code)
     End Sub
 
     ''' <summary>薬種区分のコンボを指定コードに合わせる</summary>
-    Private Sub M(ByVal code As String)
+    Private Sub SelectPsMedType(ByVal code As String)
         lbl_ps_med_type.Text = mf_get(9002011, code, GetPsMedTypeName(code))
         switch_ps_med_type_combo_item(code)
     End Sub
@@ -30,16 +25,16 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     ''' <summary>
     ''' 薬種区分の一覧を作り直す。表示範囲のある行と、この記録の区分・いま選んだ区分を並べる
     ''' </summary>
-    Private Sub bas(ByVal str As String)
+    Private Sub RebuildPsMedTypeItems(ByVal str As String)
         Try
             cbbx_ps_med_type.Items.Clear()
             Dim tmp As String = ""
-            If ea Is Nothing Then
+            If row_edit Is Nothing Then
                 tmp = mf_get(9002010, 0)
             Else
-                tmp = mf_MoveInteger(mf_pxRow_get_String(ea, NMEPP.PS_NO), 2, 2)
+                tmp = mf_MoveInteger(mf_pxRow_get_String(row_edit, NMEPP.PS_NO), 2, 2)
             End If
-            For Each row As DataRow In dz.Rows
+            For Each row As DataRow In ps_med_type_master.Rows
                 Dim bunruikomoku_bunrui_kubun As String = mf_pxRow_get_String_Trim(row, NMLBG.BUNRUIKOMOKU_BUNRUI_KUBUN)
                 Dim disp_range As String = mf_pxRow_get_String(row, NMLBG.DISP_RANGE)
                 If disp_range <> "" OrElse bunruikomoku_bunrui_kubun = tmp OrElse bunruikomoku_bunrui_kubun = str Then
@@ -76,11 +71,11 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     End Function
 
     Private Function mf_IsPsGrp(ByVal code As String) As Boolean
-        Return HasKubun(dy, code)
+        Return HasKubun(ps_grp_master, code)
     End Function
 
     Private Function mf_IsPsMecdGrp(ByVal code As String) As Boolean
-        Return HasKubun(dz, code)
+        Return HasKubun(ps_med_type_master, code)
     End Function
 
     Private Function HasKubun(ByVal dt As DataTable, ByVal code As String) As Boolean

@@ -2,18 +2,18 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     Inherits System.Windows.Forms.Form
 
     ' フィールド
-    Private dx As DataTable = Nothing
+    Private prescription_master As DataTable = Nothing
     ''' <summary>
     ''' Friend, so other code in the assembly can read these copies, which are separate from the
     ''' tables passed in.
     ''' </summary>
-    Friend dy As DataTable = Nothing
-    Friend dz As DataTable = Nothing
+    Friend ps_grp_master As DataTable = Nothing
+    Friend ps_med_type_master As DataTable = Nothing
     ''' <summary>
     ''' Stays Nothing when the add constructor is used and is set only by the edit constructor, so
     ''' Nothing here marks the dialog as adding a new medicine.
     ''' </summary>
-    Private ea As DataRow = Nothing
+    Private row_edit As DataRow = Nothing
 
     ' --------------------------------------------------------------------------------
     ' コンストラクタ
@@ -22,17 +22,17 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     Public Sub New(ByVal mst_prescription As DataTable, ByVal mst_ps_grp As DataTable, ByVal mst_ps_med_type As DataTable)
 
         ' この呼び出しはデザイナで必要です。
-        eb()
+        InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
 
-        Me.dx = mst_prescription ' 【参照渡し】※参照渡しのほうが動作が速い
+        Me.prescription_master = mst_prescription ' 【参照渡し】※参照渡しのほうが動作が速い
 
         ' Copy gives this dialog its own tables, so changes made here do not reach the caller's
         ' group or type masters. A Nothing argument throws NullReferenceException here, before the
         ' dialog is shown.
-        Me.dy = mst_ps_grp.Copy ' 薬分類
-        Me.dz = mst_ps_med_type.Copy ' 薬種区分
+        Me.ps_grp_master = mst_ps_grp.Copy ' 薬分類
+        Me.ps_med_type_master = mst_ps_med_type.Copy ' 薬種区分
 
     End Sub
 
@@ -40,20 +40,20 @@ Partial Public Class DialogEkartePrescriptionAddEdit
     Public Sub New(ByVal row_edit As DataRow, ByVal mst_prescription As DataTable, ByVal mst_ps_grp As DataTable, ByVal mst_ps_med_type As DataTable)
 
         ' この呼び出しはデザイナで必要です。
-        eb()
+        InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
 
-        Me.ea = row_edit
+        Me.row_edit = row_edit
 
         ' Not copied, so rows added or changed through this table show up in the caller's
         ' prescription master at once.
-        Me.dx = mst_prescription ' 【参照渡し】※参照渡しのほうが動作が速い
+        Me.prescription_master = mst_prescription ' 【参照渡し】※参照渡しのほうが動作が速い
 
         ' As in the add constructor, these are independent copies, and a Nothing argument throws
         ' NullReferenceException here.
-        Me.dy = mst_ps_grp.Copy ' 薬分類
-        Me.dz = mst_ps_med_type.Copy ' 薬種区分
+        Me.ps_grp_master = mst_ps_grp.Copy ' 薬分類
+        Me.ps_med_type_master = mst_ps_med_type.Copy ' 薬種区分
 
     End Sub
 

@@ -217,8 +217,8 @@ Partial Public Class FormEkartePrescription
         form1 = New DialogEkartePrescriptionAddEdit(Me.am_dt_ps_data, Me.ar_dt_pt_data, Me.as_dt_drug_data)
         If form1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '処理結果をコピーして受け取る
-            Me.ar_dt_pt_data = form1.dy.Copy
-            Me.as_dt_drug_data = form1.dz.Copy
+            Me.ar_dt_pt_data = form1.ps_grp_master.Copy
+            Me.as_dt_drug_data = form1.ps_med_type_master.Copy
             Me.DispGridRows()
 
             'グリッドの選択行をセット
@@ -259,9 +259,9 @@ Partial Public Class FormEkartePrescription
 
                 '処理結果をコピーして受け取る
                 Me.ar_dt_pt_data.Dispose()
-                Me.ar_dt_pt_data = form1.dy.Copy
+                Me.ar_dt_pt_data = form1.ps_grp_master.Copy
                 Me.as_dt_drug_data.Dispose()
-                Me.as_dt_drug_data = form1.dz.Copy
+                Me.as_dt_drug_data = form1.ps_med_type_master.Copy
 
                 '単位データに含まれる対象データを更新
                 For Each dr As DataRow In Me.am_dt_ps_data.Rows

@@ -206,7 +206,7 @@ Public Class SystemMasterTests
                                                                     Press(f, "btn_ok")
                                                                 End Sub)
                     Press(dlg, "btn_ps_grp")
-                    Assert.Equal("内服薬", CStr(Member(Of DataTable)(dlg, "dy").Rows(0)("bunrui_name")))
+                    Assert.Equal("内服薬", CStr(Member(Of DataTable)(dlg, "ps_grp_master").Rows(0)("bunrui_name")))
                 End If
                 Assert.Null(FormEvents.Click(dlg, "btn_ok_Click"))
                 If entry = "セファレキシン" Then
