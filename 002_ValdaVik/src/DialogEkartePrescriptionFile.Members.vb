@@ -1,34 +1,6 @@
-' DialogEkartePrescriptionFile: the results FormEkartePrescription reads, the import/export steps its pieces call,
-' and the texts, column names and filters they use (numbered texts and mangled names read the hidden table W.ap).
+' DialogEkartePrescriptionFile: the import/export steps its pieces call, and the texts, column names and filters
+' they use (numbered texts and mangled names read the hidden table W.ap).
 Partial Class DialogEkartePrescriptionFile
-
-    ''' <summary>単位リスト (インポートで更新される)</summary>
-    Friend ReadOnly Property eg As DataTable
-        Get
-            Return dtMST_PS_Export
-        End Get
-    End Property
-
-    ''' <summary>インポートを行ったか</summary>
-    Friend ReadOnly Property eh As Boolean
-        Get
-            Return IsCheckedDuplicated
-        End Get
-    End Property
-
-    ''' <summary>処方分類</summary>
-    Friend ReadOnly Property ei As DataTable
-        Get
-            Return dtMST_PS_Grp
-        End Get
-    End Property
-
-    ''' <summary>処方単位</summary>
-    Friend ReadOnly Property ej As DataTable
-        Get
-            Return dtMST_PS_Med_Type
-        End Get
-    End Property
 
     ''' <summary>
     ''' インポート：Excel ファイルを選んで読み込む (読めたら True)

@@ -483,14 +483,14 @@ Partial Public Class FormEkartePrescription
         form1 = New DialogEkartePrescriptionFile(Me.am_dt_ps_data, Me.ar_dt_pt_data, Me.as_dt_drug_data)
         form1.ShowDialog(Me)
 
-        If form1.eh = True Then
+        If form1.IsCheckedDuplicated = True Then
             an_data_changed = True
             Me.am_dt_ps_data.Dispose()
             Me.ar_dt_pt_data.Dispose()
             Me.as_dt_drug_data.Dispose()
-            Me.am_dt_ps_data = form1.eg.Copy
-            Me.ar_dt_pt_data = form1.ei.Copy
-            Me.as_dt_drug_data = form1.ej.Copy
+            Me.am_dt_ps_data = form1.dtMST_PS_Export.Copy
+            Me.ar_dt_pt_data = form1.dtMST_PS_Grp.Copy
+            Me.as_dt_drug_data = form1.dtMST_PS_Med_Type.Copy
             Me.DispGridRows()
         End If
 
