@@ -1,15 +1,6 @@
-' FormEkartePrescription: the save handlers its constructor wires and the flag FormMain reads.
+' FormEkartePrescription: the save handlers its constructor wires.
 ' Texts are written here; the list is written back to the table it was read from.
 Partial Public Class FormEkartePrescription
-
-    ''' <summary>
-    ''' 一時保存したか (FormMain が OK 後の通知に使う)
-    ''' </summary>
-    Friend ReadOnly Property ahp As Boolean
-        Get
-            Return ap_return_to_previous_form
-        End Get
-    End Property
 
     ''' <summary>
     ''' 登録ボタン押下

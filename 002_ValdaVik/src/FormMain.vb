@@ -553,8 +553,8 @@ Partial Public Class FormMain
     Private Sub btn_etc9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ekarte_med_term.Click
         Dim form_new As New FormEkarteMedicalTerm
         If (form_new.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
-            ' After OK, the notice text depends on the form's aeb flag.
-            If (form_new.aeb) Then
+            ' After OK, the notice text depends on the form's isTempSaved flag.
+            If (form_new.isTempSaved) Then
                 Global.W.CommonModule.ShowNotice(ap.eht, Me)
             Else
                 Global.W.CommonModule.ShowNotice(ap.ehu, Me)
@@ -568,8 +568,8 @@ Partial Public Class FormMain
     Private Sub btn_etc10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ekarte_prescription.Click
         Dim form_new As New FormEkartePrescription
         If (form_new.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
-            ' After OK, the notice text depends on the form's ahp flag.
-            If (form_new.ahp) Then
+            ' After OK, the notice text depends on the form's ap_return_to_previous_form flag.
+            If (form_new.ap_return_to_previous_form) Then
                 Global.W.CommonModule.ShowNotice(ap.ehr, Me)
             Else
                 Global.W.CommonModule.ShowNotice(ap.ehs, Me)
