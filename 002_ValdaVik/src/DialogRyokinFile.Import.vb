@@ -5,7 +5,7 @@ Partial Public Class DialogRyokinFile
     Inherits System.Windows.Forms.Form
 
     ''' <summary>インポートを実行したかどうか。</summary>
-    Friend aoz As Boolean
+    Friend is_imported As Boolean
 
     ''' <summary>CSV　認識データ　総項目数</summary>
     Private ReadOnly apa As Integer
@@ -51,8 +51,8 @@ Partial Public Class DialogRyokinFile
 
                 If rbtn_import_csv.Checked Then
 
-                    ' On a failed import the dialog stays open and aoz stays False.
-                    If Not R(openFileDialog.FileName) Then
+                    ' On a failed import the dialog stays open and is_imported stays False.
+                    If Not SubImportCsv(openFileDialog.FileName) Then
                         Exit Sub
                     End If
 
@@ -60,7 +60,7 @@ Partial Public Class DialogRyokinFile
 
                 ElseIf rbtn_import_xls.Checked Then
 
-                    If Not v(openFileDialog.FileName) Then
+                    If Not readFile_v1(openFileDialog.FileName) Then
 
                         Exit Sub
                     End If
@@ -68,7 +68,7 @@ Partial Public Class DialogRyokinFile
                     Global.W.CommonModule.ShowNotice(ap.ezt, Me)
 
                 ElseIf rbtn_import_tabtxt.Checked Then
-                    If Not apj(openFileDialog.FileName) Then
+                    If Not SubImportCsv(openFileDialog.FileName) Then
 
                         Exit Sub
                     End If
@@ -76,9 +76,9 @@ Partial Public Class DialogRyokinFile
                     Global.W.CommonModule.ShowNotice(ap.ezu, Me)
                 End If
 
-                ' aoz is set before Close, so the caller reads True only after a successful
+                ' is_imported is set before Close, so the caller reads True only after a successful
                 ' import.
-                aoz = True
+                is_imported = True
 
                 Me.Close()
             End If

@@ -1,9 +1,9 @@
 Partial Public Class DialogRyokinFile
 
-    ''' <summary>インポートを実行したかどうか (aoz)</summary>
+    ''' <summary>インポートを実行したかどうか (is_imported)</summary>
     Friend ReadOnly Property is_import_ok As Boolean
         Get
-            Return aoz
+            Return is_imported
         End Get
     End Property
 
@@ -13,21 +13,6 @@ Partial Public Class DialogRyokinFile
             Return m_newData
         End Get
     End Property
-
-    ''' <summary>CSVファイルの取込</summary>
-    Private Function R(ByVal pathCsv As String) As Boolean
-        Return SubImportCsv(pathCsv)
-    End Function
-
-    ''' <summary>エクセルファイルの取込</summary>
-    Private Function v(ByVal pathReadFile As String) As Boolean
-        Return readFile_v1(pathReadFile)
-    End Function
-
-    ''' <summary>タブ区切りテキストの取込 (CSV と同じ読込)</summary>
-    Private Function apj(ByVal pathTxt As String) As Boolean
-        Return SubImportCsv(pathTxt)
-    End Function
 
     ''' <summary>新規取り込み</summary>
     Private Function insertData(ByVal rows As DataRow()) As Boolean
