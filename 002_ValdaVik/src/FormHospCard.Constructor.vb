@@ -23,7 +23,7 @@ Partial Public Class FormHospCard
     Private afa As Byte() = Nothing
 
     Public Sub New()
-        afb()
+        InitializeComponent()
     End Sub
 
     'Форма переопределяет dispose для очистки списка компонентов.

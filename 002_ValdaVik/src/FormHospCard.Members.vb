@@ -121,10 +121,6 @@ Partial Public Class FormHospCard
     End Property
 #End Region
 
-    Private Sub afb()
-        InitializeComponent()
-    End Sub
-
 #Region "メッセージ"
     ''' <summary>
     ''' メッセージをキーで取得する
