@@ -315,12 +315,4 @@ Partial Class FormImgCategory
         init_list(c1fg)
     End Sub
 
-    Private Sub afm(ByVal large_id As Integer)
-        Bind_SmallGrp(large_id)
-    End Sub
-
-    Private Sub Dr(ByVal sender As Object, ByVal e As EventArgs)
-        btn_small_grp_edit_Click(sender, e)
-    End Sub
-
 End Class

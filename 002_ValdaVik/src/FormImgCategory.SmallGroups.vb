@@ -63,7 +63,7 @@ Partial Public Class FormImgCategory
 
                 '現在の行を保持
                 Dim _row As Integer = .Row
-                Call afm(_grp_large_id)
+                Call Bind_SmallGrp(_grp_large_id)
 
                 '削除した後、カーソルを次の行に移動させる
                 Call Global.W.CommonModule.SelectNearRow(_row, c1fg_small_grp)
@@ -95,7 +95,7 @@ Partial Public Class FormImgCategory
     '中分類マスタ 小分類グリッド セルダブルクリック時
     Private Sub c1fg_small_grp_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles c1fg_small_grp.DoubleClick
         '編集ボタン押下処理
-        Dr(btn_small_grp_edit, Nothing)
+        btn_small_grp_edit_Click(btn_small_grp_edit, Nothing)
     End Sub
 
     '中分類マスタ 小分類グリッド 行ドラッグ＆ドロップ後実行
