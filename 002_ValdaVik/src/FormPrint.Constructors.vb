@@ -224,12 +224,12 @@ Partial Public Class FormPrint
     End Sub
 
     Private Sub init()
-        Call W6()
-        Call Wn()
-        Call avo()
-        Call avp()
-        Call avq()
-        Call avr()
+        Call loadSavedSettings()
+        Call setPrinterCombo()
+        Call setPaperSizeCombo()
+        Call setOrientation()
+        Call setPaperSourceAndMode()
+        Call showSavedSettings()
     End Sub
 
 End Class

@@ -9,19 +9,19 @@ Partial Public Class FormPrint
     ''' <summary>
     ''' Reports that receive the settings whenever paper or tray changes; may be Nothing.
     ''' </summary>
-    Private auw As System.Collections.Generic.List(Of C1Report)    '印刷対象レポート
-    Private aux As String       'レポートファイル名称
-    Private auy As String       '対象のプリンタ
-    Private auz As String       '対象プリンタの印字規格名
-    Private ava As Boolean      '横向き印字フラグ
-    Private avc As Boolean      'カラー印字フラグ
+    Private target_reports As System.Collections.Generic.List(Of C1Report)    '印刷対象レポート
+    Private report_name As String       'レポートファイル名称
+    Private saved_printer_name As String       '対象のプリンタ
+    Private saved_paper_name As String       '対象プリンタの印字規格名
+    Private saved_landscape As Boolean      '横向き印字フラグ
+    Private saved_color As Boolean      'カラー印字フラグ
 
-    Private avb As String       'プリンタのデフォルト印刷用紙供給トレイ名称
-    Private avd As Boolean      'オプション表示の場合にTrue
+    Private saved_source_name As String       'プリンタのデフォルト印刷用紙供給トレイ名称
+    Private is_option As Boolean      'オプション表示の場合にTrue
     ''' <summary>
     ''' -1 when no sheet name of the current printer contains the marker.
     ''' </summary>
-    Private ave As Integer      '識別文字列を含む用紙サイズのインデックス
+    Private marker_paper_index As Integer      '識別文字列を含む用紙サイズのインデックス
 
 #End Region
 
@@ -35,7 +35,7 @@ Partial Public Class FormPrint
         Dim pKind As Integer = System.Drawing.Printing.PaperKind.A4
         Dim printerPaperName As String = ""
         ' An unlisted report name keeps A4 and leaves printerPaperName empty for the warning text.
-        Select Case aux
+        Select Case report_name
             Case W.ClsConst.A4PORT
                 pKind = System.Drawing.Printing.PaperKind.A4
                 printerPaperName = W.ClsConst.A4PORT
@@ -58,7 +58,7 @@ Partial Public Class FormPrint
 
         ' Registry.GetValue returns the default (the current paper name) when the value is
         ' missing, but Nothing when the key is missing, so the check below is needed.
-        Dim printerP_Name As String = CStr(Microsoft.Win32.Registry.GetValue(getRegKeyName(aux), W.ClsConst.REG_NAME_PAPERNAME, m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName))   '対象印刷規格名(レジストリに保存された印字規格名)
+        Dim printerP_Name As String = CStr(Microsoft.Win32.Registry.GetValue(getRegKeyName(report_name), W.ClsConst.REG_NAME_PAPERNAME, m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName))   '対象印刷規格名(レジストリに保存された印字規格名)
 
         Dim pSize As System.Drawing.Printing.PaperSize = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize
         Dim isPrinterHavePaperSize As Boolean = False
@@ -77,7 +77,7 @@ Partial Public Class FormPrint
                 ' wins; the stored name lets a driver-specific sheet take priority over a Kind
                 ' match only if it comes earlier in the list.
                 If printerP_Name = _PaperSize.PaperName OrElse pKind = _PaperSize.Kind Then
-                    If Me.avd = False Then
+                    If Me.is_option = False Then
                         setPaperSize(_PaperSize.PaperName)
                     End If
                     pSize = _PaperSize
@@ -165,7 +165,7 @@ Partial Public Class FormPrint
                     ' A tall-listed sheet prints a portrait card in portrait, while the
                     ' wide-listed case below swaps the orientation so the printed result keeps the
                     ' report's orientation.
-                    If aux = W.ClsConst.HOSPCARD_PORT Then
+                    If report_name = W.ClsConst.HOSPCARD_PORT Then
                         Me.rbtn_portrait.Checked = True
                     Else
                         Me.rbtn_landscape.Checked = True
@@ -177,7 +177,7 @@ Partial Public Class FormPrint
                 If _PaperSize.Height >= 216 And _PaperSize.Height <= 217 Then
                     setPaperSize(_PaperSize.PaperName)
                     IsPaperHospCard = True
-                    If aux = W.ClsConst.HOSPCARD_PORT Then
+                    If report_name = W.ClsConst.HOSPCARD_PORT Then
                         Me.rbtn_landscape.Checked = True
                     Else
                         Me.rbtn_portrait.Checked = True
@@ -248,7 +248,7 @@ Partial Public Class FormPrint
                 If selectedPaperSize.PaperName.Equals(pName) Then
                     pSet.DefaultPageSettings.PaperSize = selectedPaperSize
                     Exit For
-                ElseIf ave <> -1 AndAlso selectedPaperSize.PaperName.IndexOf(pName) > -1 Then
+                ElseIf marker_paper_index <> -1 AndAlso selectedPaperSize.PaperName.IndexOf(pName) > -1 Then
                     pSet.DefaultPageSettings.PaperSize = selectedPaperSize
                     Exit For
                 End If
@@ -258,13 +258,13 @@ Partial Public Class FormPrint
         m_printdoc.PrinterSettings = pSet
 
         'ReportのPrintDocumentも更新する
-        If Me.auw IsNot Nothing Then
+        If Me.target_reports IsNot Nothing Then
             ' Each report is given the dialog's settings so it prints with the chosen printer and
             ' paper.
-            For i As Integer = 0 To Me.auw.Count - 1
-                Dim report As C1Report = Me.auw(i)
+            For i As Integer = 0 To Me.target_reports.Count - 1
+                Dim report As C1Report = Me.target_reports(i)
                 report.Document.PrinterSettings = pSet
-                Me.auw(i) = report
+                Me.target_reports(i) = report
             Next
         End If
 
@@ -280,12 +280,12 @@ Partial Public Class FormPrint
         Next prtName
 
         Dim selectedprtName As String = ""
-        ' When avd is True the printer already in m_printdoc is preselected, otherwise the one in
-        ' auy.
-        If avd <> False Then
+        ' When is_option is True the printer already in m_printdoc is preselected, otherwise the one in
+        ' saved_printer_name.
+        If is_option <> False Then
             selectedprtName = m_printdoc.PrinterSettings.PrinterName
         Else
-            selectedprtName = Me.auy
+            selectedprtName = Me.saved_printer_name
         End If
 
         Try
@@ -311,8 +311,8 @@ Partial Public Class FormPrint
         Dim p_name1 As String = m_printdoc.PrinterSettings.PrinterName
         Me.lbl_setting_printername.Text = p_name1
 
-        ' Compares with auy to tell whether the shown printer is the report's own printer.
-        If p_name1 = Me.auy Then
+        ' Compares with saved_printer_name to tell whether the shown printer is the report's own printer.
+        If p_name1 = Me.saved_printer_name Then
             lbl_printdest.Text = CStr(W.ap.dhz())
         Else
             lbl_printdest.Text = CStr(W.ap.dia())
@@ -328,7 +328,7 @@ Partial Public Class FormPrint
 
         Dim pSizes As System.Drawing.Printing.PrinterSettings.PaperSizeCollection = m_printdoc.PrinterSettings.PaperSizes
         '用紙サイズ候補を追加
-        ave = -1
+        marker_paper_index = -1
         Dim i As Integer
         Dim strPrinterType As String
         For i = 0 To pSizes.Count - 1
@@ -336,7 +336,7 @@ Partial Public Class FormPrint
             If strPrinterType.IndexOf(CStr(W.ap.dhy())) <> -1 Then
                 'メーカー名削除
                 strPrinterType = strPrinterType.Substring(strPrinterType.IndexOf(CStr(W.ap.dhy())))
-                ave = i
+                marker_paper_index = i
             End If
             Me.cbbx_papername.Items.Add(strPrinterType)
         Next i
@@ -420,7 +420,7 @@ Partial Public Class FormPrint
 
     ' 印刷用紙の表示
     Private Sub showPaper()
-        Select Case aux
+        Select Case report_name
             Case W.ClsConst.A4PORT
                 Me.pbx_sheet.Image = My.Resources.A4Port
             Case W.ClsConst.A4LAND
@@ -477,14 +477,14 @@ Partial Public Class FormPrint
         ' The paper list differs by printer, so the paper match and size text are redone after the
         ' printer changes.
         setPaperInfo()              ' 用紙の状態表示
-        W9()
+        resetPaperCombos()
         ' The save button is only ever enabled here, never disabled, so returning to the original
         ' printer keeps it enabled.
-        If Me.auy <> cbbx_printers.Items(cbbx_printers.SelectedIndex) Then
+        If Me.saved_printer_name <> cbbx_printers.Items(cbbx_printers.SelectedIndex) Then
             btn_save.Enabled = True ' 保存ボタン使用可不可
         End If
 
-        avw()
+        showPrinterNameOnLabel()
 
     End Sub
     'ページ情報の表示
@@ -492,8 +492,8 @@ Partial Public Class FormPrint
         setPaperSize(cbbx_papername.SelectedItem.ToString)
 
         setPageInfo()              ' 用紙の状態表示
-        ' auz is compared with the trimmed combo text, not the driver's full paper name.
-        If Me.auz <> Me.cbbx_papername.Items(Me.cbbx_papername.SelectedIndex) Then
+        ' saved_paper_name is compared with the trimmed combo text, not the driver's full paper name.
+        If Me.saved_paper_name <> Me.cbbx_papername.Items(Me.cbbx_papername.SelectedIndex) Then
             btn_save.Enabled = True
         End If
     End Sub
@@ -530,8 +530,8 @@ Partial Public Class FormPrint
 
                 m_printdoc.PrinterSettings = pSizes
 
-                ' ava holds the orientation the dialog opened with.
-                If Me.ava <> rbtn_landscape.Checked Then
+                ' saved_landscape holds the orientation the dialog opened with.
+                If Me.saved_landscape <> rbtn_landscape.Checked Then
                     btn_save.Enabled = True
                 End If
             End If
@@ -558,16 +558,16 @@ Partial Public Class FormPrint
             Next tray
         End If
         m_printdoc.PrinterSettings = pSetting
-        If Me.auw IsNot Nothing Then
-            For i As Integer = 0 To Me.auw.Count - 1
-                Dim report As C1Report = Me.auw(i)
+        If Me.target_reports IsNot Nothing Then
+            For i As Integer = 0 To Me.target_reports.Count - 1
+                Dim report As C1Report = Me.target_reports(i)
                 report.Document.PrinterSettings = pSetting
-                Me.auw(i) = report
+                Me.target_reports(i) = report
             Next
         End If
 
-        ' avb holds the tray name the dialog opened with.
-        If Me.avb <> cbbx_sourcename.Items(Me.cbbx_sourcename.SelectedIndex) Then
+        ' saved_source_name holds the tray name the dialog opened with.
+        If Me.saved_source_name <> cbbx_sourcename.Items(Me.cbbx_sourcename.SelectedIndex) Then
             btn_save.Enabled = True
         End If
 
@@ -582,7 +582,7 @@ Partial Public Class FormPrint
                 Dim pSizes As System.Drawing.Printing.PrinterSettings = m_printdoc.PrinterSettings
                 pSizes.DefaultPageSettings.Color = rbtn_color.Checked
                 m_printdoc.PrinterSettings = pSizes
-                If avc <> rbtn_color.Checked Then
+                If saved_color <> rbtn_color.Checked Then
                     btn_save.Enabled = True
                 End If
 

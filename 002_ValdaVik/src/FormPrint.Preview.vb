@@ -24,19 +24,19 @@ Partial Public Class FormPrint
     ''' <summary>
     ''' 帳票名と、レジストリに保存された設定を読み込む
     ''' </summary>
-    Private Sub W6()
-        aux = m_sheettype
+    Private Sub loadSavedSettings()
+        report_name = m_sheettype
         target_reg_path = m_sheettype
-        auw = m_c1reports
-        avd = False
+        target_reports = m_c1reports
+        is_option = False
 
         Dim reg_path As String = getRegistryPath(target_reg_path)
         With m_printdoc.PrinterSettings.DefaultPageSettings
-            auy = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_PRINTERNAME, Nothing), m_printdoc.PrinterSettings.PrinterName))
-            auz = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_PAPERNAME, Nothing), .PaperSize.PaperName))
-            ava = CStr(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_LANDSCAPE, REG_VALUE_OFF)) = REG_VALUE_ON
-            avc = CStr(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_COLOR, REG_VALUE_OFF)) = REG_VALUE_ON
-            avb = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_SOURCENAME, Nothing), .PaperSource.SourceName))
+            saved_printer_name = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_PRINTERNAME, Nothing), m_printdoc.PrinterSettings.PrinterName))
+            saved_paper_name = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_PAPERNAME, Nothing), .PaperSize.PaperName))
+            saved_landscape = CStr(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_LANDSCAPE, REG_VALUE_OFF)) = REG_VALUE_ON
+            saved_color = CStr(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_COLOR, REG_VALUE_OFF)) = REG_VALUE_ON
+            saved_source_name = CStr(If(Registry.GetValue(reg_path, W.ClsConst.REG_NAME_SOURCENAME, Nothing), .PaperSource.SourceName))
         End With
 
         'レジストリの設定でPrintDocumentオブジェクトを設定
@@ -44,30 +44,9 @@ Partial Public Class FormPrint
     End Sub
 
     ''' <summary>
-    ''' プリンタの一覧
-    ''' </summary>
-    Private Sub Wn()
-        setPrinterCombo()
-    End Sub
-
-    ''' <summary>
-    ''' 用紙サイズの一覧
-    ''' </summary>
-    Private Sub avo()
-        setPaperSizeCombo()
-    End Sub
-
-    ''' <summary>
-    ''' 用紙の向き
-    ''' </summary>
-    Private Sub avp()
-        setOrientation()
-    End Sub
-
-    ''' <summary>
     ''' 給紙方法と印刷色
     ''' </summary>
-    Private Sub avq()
+    Private Sub setPaperSourceAndMode()
         setPaperSource()
         setPrinterMode()
     End Sub
@@ -75,7 +54,7 @@ Partial Public Class FormPrint
     ''' <summary>
     ''' 用紙の絵と、保存されている設定の表示
     ''' </summary>
-    Private Sub avr()
+    Private Sub showSavedSettings()
         showPaper()
         If isSetted Then
             showPrintLayout()
@@ -86,18 +65,12 @@ Partial Public Class FormPrint
     ''' <summary>
     ''' プリンタを変えた時: 用紙サイズ・給紙方法・印刷色を選び直す
     ''' </summary>
-    Private Sub W9()
+    Private Sub resetPaperCombos()
         setPaperSizeCombo()
         setPaperSource()
         setPrinterMode()
     End Sub
 
-    ''' <summary>
-    ''' プリンタを変えた時: 印刷先の表示
-    ''' </summary>
-    Private Sub avw()
-        showPrinterNameOnLabel()
-    End Sub
 #End Region
 
 #Region "設定"
@@ -153,11 +126,11 @@ Partial Public Class FormPrint
             Registry.SetValue(reg_path, W.ClsConst.REG_NAME_SOURCENAME, .DefaultPageSettings.PaperSource.SourceName)
             Registry.SetValue(reg_path, W.ClsConst.REG_NAME_COLOR, If(.DefaultPageSettings.Color, REG_VALUE_ON, REG_VALUE_OFF))
         End With
-        auy = m_printdoc.PrinterSettings.PrinterName
-        auz = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName
-        ava = m_printdoc.PrinterSettings.DefaultPageSettings.Landscape
-        avc = m_printdoc.PrinterSettings.DefaultPageSettings.Color
-        avb = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSource.SourceName
+        saved_printer_name = m_printdoc.PrinterSettings.PrinterName
+        saved_paper_name = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSize.PaperName
+        saved_landscape = m_printdoc.PrinterSettings.DefaultPageSettings.Landscape
+        saved_color = m_printdoc.PrinterSettings.DefaultPageSettings.Color
+        saved_source_name = m_printdoc.PrinterSettings.DefaultPageSettings.PaperSource.SourceName
     End Sub
 
     ''' <summary>
