@@ -106,11 +106,6 @@ Partial Public Class FormRyokin
         DispRyokinData(category)
     End Sub
 
-    ''' <summary>選択したカテゴリの料金一覧を再表示する</summary>
-    Private Sub a(ByVal category As Integer)
-        DispRyokinData(category)
-    End Sub
-
     ''' <summary>
     ''' カテゴリの料金を一覧に表示する。1件を2行で表示し (2行目は検索ワード)、列名が料金マスタの列名と
     ''' 同じ列に値を入れる。
@@ -182,7 +177,7 @@ Partial Public Class FormRyokin
     End Function
 
     ''' <summary>一時テーブル (TMP_RYOKIN, TMP_RYOKIN_CATEGORY) のSQL文</summary>
-    Private Function o() As String
+    Private Function GetTmpRyokinSql() As String
         Return mainデータテーブルをSQL文に変換して返す(_dt_ryokin) & rightデータテーブルをSQL文に変換して返す(_dt_ryokin_category)
     End Function
 
@@ -203,7 +198,7 @@ Partial Public Class FormRyokin
     End Sub
 
     ''' <summary>エラー表示</summary>
-    Private Sub Er(ByVal message As String)
+    Private Sub ShowError(ByVal message As String)
         MsgBox(message)
     End Sub
 

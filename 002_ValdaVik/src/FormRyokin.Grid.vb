@@ -255,7 +255,7 @@ Partial Public Class FormRyokin
         If dlg.ShowDialog() = DialogResult.OK Then
             Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.fiy()), Me)
             ' The list is reloaded so the new record shows up before it is searched for.
-            a(c1fg_category.Row)
+            DispRyokinData(c1fg_category.Row)
             Dim find_row As Integer = c1fg_ryokin.FindRow(CStr(dlg.RyokinNo), c1fg_ryokin.Rows.Fixed, c1fg_ryokin.Cols(CStr(Global.W.ap.erb())).Index, True)
             If find_row <> -1 Then
                 c1fg_ryokin.Row = find_row
@@ -296,7 +296,7 @@ Partial Public Class FormRyokin
                 ' The scroll position is saved before the reload and restored after it, so the
                 ' list does not jump. Only the selection moves to the edited record.
                 Dim top_row As Integer = c1fg_ryokin.TopRow
-                a(c1fg_category.Row)
+                DispRyokinData(c1fg_category.Row)
                 c1fg_ryokin.TopRow = top_row
                 Dim find_row As Integer = c1fg_ryokin.FindRow(CStr(dlg.RyokinNo), c1fg_ryokin.Rows.Fixed, c1fg_ryokin.Cols(CStr(Global.W.ap.erb())).Index, True)
                 c1fg_ryokin.Row = find_row

@@ -178,7 +178,7 @@ Partial Public Class FormRyokin
                 cmd.ExecuteNonQuery()
 
             Catch ex As Exception
-                Call Er(ex.ToString())
+                Call ShowError(ex.ToString())
             Finally
                 cn.Close()
             End Try
@@ -364,7 +364,7 @@ Partial Public Class FormRyokin
     ''' </summary>
     ''' <returns>データベースに更新が成功した場合はTrueを返す</returns>
     Private Function もとへデータベースの更新() As Boolean
-        Dim sql As String = o()
+        Dim sql As String = GetTmpRyokinSql()
         If sql = "" Then Return True
 
         Dim cn As New SqlClient.SqlConnection(W.ClsConst.CONN_STR_2)
@@ -378,7 +378,7 @@ Partial Public Class FormRyokin
                 cmd.Transaction.Commit()
             Catch ex As Exception
                 cmd.Transaction.Rollback()
-                Er(ex.ToString())
+                ShowError(ex.ToString())
                 cn.Close()
                 Return False
             End Try
