@@ -11,11 +11,4 @@ Partial Class DialogKensaUser
     Private Shared ReadOnly COLMUN_KIND2_NAME1 As String = "pet_kind_name"
     Private Shared ReadOnly TITLE_CMN_CONFIRM As String = "確認"
 
-    ''' <summary>
-    ''' 名前の入力を MaxLength (Shift_JIS のバイト数) までにする
-    ''' </summary>
-    Private Sub M(sender As Object, e As KeyPressEventArgs)
-        Global.W.CommonModule.TextBoxByteSizeLimit(sender, e)
-    End Sub
-
 End Class

@@ -11,10 +11,10 @@ Public Class DialogKensaUser
 
     Public Sub New()
         InitializeComponent()
-        AddHandler tbx_name1.KeyPress, AddressOf M
-        AddHandler tbx_name2.KeyPress, AddressOf M
-        AddHandler tbx_name3.KeyPress, AddressOf M
-        AddHandler tbx_name4.KeyPress, AddressOf M
+        AddHandler tbx_name1.KeyPress, AddressOf TextBoxByteSizeLimit
+        AddHandler tbx_name2.KeyPress, AddressOf TextBoxByteSizeLimit
+        AddHandler tbx_name3.KeyPress, AddressOf TextBoxByteSizeLimit
+        AddHandler tbx_name4.KeyPress, AddressOf TextBoxByteSizeLimit
     End Sub
 
     Private Sub DialogKensaUser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
