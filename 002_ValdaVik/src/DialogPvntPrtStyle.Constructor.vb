@@ -1,10 +1,10 @@
 Partial Class DialogPvntPrtStyle
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly zz As System.Drawing.Point
+    Private ReadOnly pos_preview_origin As System.Drawing.Point
 
     Public Sub New()
         InitializeComponent()
-        zz = pnl_pos_preview.Location
+        pos_preview_origin = pnl_pos_preview.Location
     End Sub
 End Class

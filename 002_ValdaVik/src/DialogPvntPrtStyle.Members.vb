@@ -1,14 +1,7 @@
-' DialogPvntPrtStyle: the members its pieces call: InitializeComponent and the components, the print position
+' DialogPvntPrtStyle: the members its pieces call: the components, the print position
 ' preview, the messages, the connection and tables, the MST_PRT_SETTING and MST_PRT_POS
 ' columns and the UPDATE it builds.
 Partial Class DialogPvntPrtStyle
-
-    ''' <summary>
-    ''' デザイナーの初期化 (このダイアログでは aaa)
-    ''' </summary>
-    Private Sub InitializeComponent()
-        aaa()
-    End Sub
 
     ''' <summary>
     ''' フォームのコンポーネント (破棄用)

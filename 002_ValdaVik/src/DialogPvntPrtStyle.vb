@@ -11,7 +11,7 @@ Partial Class DialogPvntPrtStyle
     ''' over this method instead of into it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub aaa()
+    Private Sub InitializeComponent()
         ' All controls are constructed before any property is set, so every reference used by the
         ' Controls.Add calls below already points at a live object.
         Me.pnl_btns = New System.Windows.Forms.Panel
