@@ -3,108 +3,7 @@ Imports System.Drawing.Imaging
 Partial Public Class FormDmPostCard
     Inherits System.Windows.Forms.Form
 
-#Region "field (別名)"
-    ' 設定データ (MST_PRT_SETTING)
-    Private Property ade As DataTable
-        Get
-            Return getDataTable
-        End Get
-        Set(value As DataTable)
-            getDataTable = value
-        End Set
-    End Property
-    ' 位置データ (MST_PRT_POS)
-    Private Property adf As DataTable
-        Get
-            Return getDataTableP
-        End Get
-        Set(value As DataTable)
-            getDataTableP = value
-        End Set
-    End Property
-    ' 料金後納マーク (メタファイル)
-    Private Property adk As Metafile
-        Get
-            Return m_metafile
-        End Get
-        Set(value As Metafile)
-            m_metafile = value
-        End Set
-    End Property
-    ' 料金後納マーク (表示用)
-    Private Property adl As Bitmap
-        Get
-            Return postpaidMark
-        End Get
-        Set(value As Bitmap)
-            postpaidMark = value
-        End Set
-    End Property
-    ' 料金後納マークの既定画像
-    Private Property adm As List(Of Metafile)
-        Get
-            Return metafiles
-        End Get
-        Set(value As List(Of Metafile))
-            metafiles = value
-        End Set
-    End Property
-    ' 登録画像
-    Private Property adn As Byte()
-        Get
-            Return settingImage
-        End Get
-        Set(value As Byte())
-            settingImage = value
-        End Set
-    End Property
-    ' 登録画像のファイル名
-    Private Property ado As String
-        Get
-            Return settingText
-        End Get
-        Set(value As String)
-            settingText = value
-        End Set
-    End Property
-    ' プレビュー更新中 (変更あり)
-    Private Property adq As Boolean
-        Get
-            Return isModified
-        End Get
-        Set(value As Boolean)
-            isModified = value
-        End Set
-    End Property
-    ' プレビューのレポート
-    Private ReadOnly Property adi As C1.C1Report.C1Report
-        Get
-            Return _vsrPreview
-        End Get
-    End Property
-#End Region
-
-#Region "method (別名)"
-    Private Sub InitSettings()
-        X()
-    End Sub
-
-    Private Sub K()
-        RefreshPreview()
-    End Sub
-
-    Private Sub UpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
-        adv(sender, e)
-    End Sub
-
-    Private Sub UpDown_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-        adu(sender, e)
-    End Sub
-
-    Private Sub Report_ReportError(ByVal sender As Object, ByVal e As C1.C1Report.ReportEventArgs)
-        adr(sender, e)
-    End Sub
-
+#Region "method"
     Private Sub DisposeBase(ByVal disposing As Boolean)
         MyBase.Dispose(disposing)
     End Sub
@@ -137,16 +36,16 @@ Partial Public Class FormDmPostCard
 
     ' 文字列リソース (W.ap) と、メッセージ・連結の呼び出し
     Private NotInheritable Class ap
-        Friend Shared Function W(ByVal text As String) As DialogResult
+        Friend Shared Function Show(ByVal text As String) As DialogResult
             Return MessageBox.Show(text)
         End Function
-        Friend Shared Function W(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Friend Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon)
         End Function
-        Friend Shared Function W(ByVal a As String, ByVal b As String) As String
+        Friend Shared Function Concat(ByVal a As String, ByVal b As String) As String
             Return a & b
         End Function
-        Friend Shared Function W(ByVal a As String, ByVal b As String, ByVal c As String) As String
+        Friend Shared Function Concat(ByVal a As String, ByVal b As String, ByVal c As String) As String
             Return a & b & c
         End Function
         Friend Shared ReadOnly Property bck() As String

@@ -10,81 +10,81 @@ Partial Public Class FormDmPostCard
     ''' <summary>
     ''' データロード
     ''' </summary>
-    Private Sub X()
+    Private Sub LoadSettings()
 
         ' マウス移動抑止
-        adq = True
+        isModified = True
 
         '----- 設定データ -----
 
         ' 後納
-        Select Case CInt(ade.Rows(0)(ap.ibd))
+        Select Case CInt(getDataTable.Rows(0)(ap.ibd))
 
             ' The mark code is shared with CreateSettingSql: -1 means postpaid printing is off, 0
-            ' means the registered image, and 1 to 4 mean adm(0) to adm(3). Because of this, adm
-            ' must hold at least four images.
+            ' means the registered image, and 1 to 4 mean metafiles(0) to metafiles(3). Because of
+            ' this, metafiles must hold at least four images.
             Case -1
                 cbx_postpaid.Checked = False
-                adk = Nothing
-                adl = Nothing
+                m_metafile = Nothing
+                postpaidMark = Nothing
 
             Case 0
                 rbtn_postpaid_org.Checked = True
                 cbx_postpaid.Checked = True
                 btn_postpaid_regist.Enabled = True
-                If adn Is Nothing Then
-                    adk = Nothing
-                    adl = Nothing
+                If settingImage Is Nothing Then
+                    m_metafile = Nothing
+                    postpaidMark = Nothing
 
                 Else
                     Dim cv As New ImageConverter()
                     'Metafileの生成
-                    If ado.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
-                        adk = CType(cv.ConvertFrom(adn), Imaging.Metafile)
+                    If settingText.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
+                        m_metafile = CType(cv.ConvertFrom(settingImage), Imaging.Metafile)
                     Else
-                        adk = Nothing
-                        adl = CType(cv.ConvertFrom(adn), Bitmap)
+                        m_metafile = Nothing
+                        postpaidMark = CType(cv.ConvertFrom(settingImage), Bitmap)
                     End If
                 End If
 
             Case 1
                 rbtn_postpaid_1.Checked = True
                 cbx_postpaid.Checked = True
-                adk = adm(0)
+                m_metafile = metafiles(0)
                 btn_postpaid_regist.Enabled = False
 
             Case 2
                 rbtn_postpaid_2.Checked = True
                 cbx_postpaid.Checked = True
-                adk = adm(1)
+                m_metafile = metafiles(1)
                 btn_postpaid_regist.Enabled = False
 
             Case 3
                 rbtn_postpaid_3.Checked = True
                 cbx_postpaid.Checked = True
-                adk = adm(2)
+                m_metafile = metafiles(2)
                 btn_postpaid_regist.Enabled = False
 
             Case 4
                 rbtn_postpaid_4.Checked = True
                 cbx_postpaid.Checked = True
-                adk = adm(3)
+                m_metafile = metafiles(3)
                 btn_postpaid_regist.Enabled = False
 
         End Select
 
         '後納
-        If adk IsNot Nothing Then
+        If m_metafile IsNot Nothing Then
             '描画用領域
-            adl = New Bitmap(adk.Width, adk.Height)
+            postpaidMark = New Bitmap(m_metafile.Width, m_metafile.Height)
             'Graphicsオブジェクトの作成
-            Dim g As Graphics = Graphics.FromImage(adl)
+            Dim g As Graphics = Graphics.FromImage(postpaidMark)
 
             Try
                 '補間方法として高品質双三次補間を指定する
                 g.InterpolationMode = InterpolationMode.HighQualityBicubic
                 '画像を描画する
-                g.DrawImage(adk, 0, 0, adl.Width, adl.Height)
+                g.DrawImage(m_metafile, 0, 0, postpaidMark.Width, postpaidMark.Height)
                 g.Dispose()
             Finally
                 If g IsNot Nothing Then
@@ -93,15 +93,15 @@ Partial Public Class FormDmPostCard
             End Try
         End If
 
-        pbx_postpaid.Image = adl
+        pbx_postpaid.Image = postpaidMark
         pbx_postpaid.Refresh()
 
         ' These flags are written as 1 or 0 by CreateSettingSql and read back here with CBool.
-        cbx_postcode_cap.Checked = CBool(ade.Rows(0)(ap.ibe))
-        cbx_line_divide.Checked = CBool(ade.Rows(0)(ap.ibf))
-        cbx_clinic.Checked = CBool(ade.Rows(0)(ap.ibg))
+        cbx_postcode_cap.Checked = CBool(getDataTable.Rows(0)(ap.ibe))
+        cbx_line_divide.Checked = CBool(getDataTable.Rows(0)(ap.ibf))
+        cbx_clinic.Checked = CBool(getDataTable.Rows(0)(ap.ibg))
 
-        Dim data_row As DataRow = adf.Rows(0)
+        Dim data_row As DataRow = getDataTableP.Rows(0)
 
         ' Each position is stored as "x,y". For example, "120,45" sets X to 120 and Y to 45. If
         ' the value has no comma, axy(1) throws. A value outside the up-down's Minimum or Maximum
@@ -123,7 +123,7 @@ Partial Public Class FormDmPostCard
         updown_clinic_y.Value = axy(1)
 
         ' マウス操作有効
-        adq = False
+        isModified = False
     End Sub
 
 #End Region
@@ -165,70 +165,70 @@ Partial Public Class FormDmPostCard
         Dim rbtn As RadioButton = CType(sender, RadioButton)
         Select Case rbtn.Name
             Case rbtn_postpaid_1.Name
-                adk = adm(0)
+                m_metafile = metafiles(0)
                 btn_postpaid_regist.Enabled = False
 
             Case rbtn_postpaid_2.Name
-                adk = adm(1)
+                m_metafile = metafiles(1)
                 btn_postpaid_regist.Enabled = False
 
             Case rbtn_postpaid_3.Name
-                adk = adm(2)
+                m_metafile = metafiles(2)
                 btn_postpaid_regist.Enabled = False
 
             Case rbtn_postpaid_4.Name
-                adk = adm(3)
+                m_metafile = metafiles(3)
                 btn_postpaid_regist.Enabled = False
 
             Case rbtn_postpaid_org.Name
                 btn_postpaid_regist.Enabled = True
-                If adn Is Nothing Then
-                    adk = Nothing
-                    adl = Nothing
+                If settingImage Is Nothing Then
+                    m_metafile = Nothing
+                    postpaidMark = Nothing
 
                 Else
                     Dim cv As New ImageConverter()
                     'Metafileの作成
-                    If ado.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
-                        adk = CType(cv.ConvertFrom(adn), Imaging.Metafile)
+                    If settingText.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
+                        m_metafile = CType(cv.ConvertFrom(settingImage), Imaging.Metafile)
                     Else
-                        adl = CType(cv.ConvertFrom(adn), Bitmap)
-                        adk = Nothing
+                        postpaidMark = CType(cv.ConvertFrom(settingImage), Bitmap)
+                        m_metafile = Nothing
                     End If
                 End If
         End Select
 
-        If adk IsNot Nothing Then
+        If m_metafile IsNot Nothing Then
             '描画用領域
-            If adl IsNot Nothing Then
-                adl.Dispose()
+            If postpaidMark IsNot Nothing Then
+                postpaidMark.Dispose()
             End If
-            adl = New Bitmap(adk.Width, adk.Height)
+            postpaidMark = New Bitmap(m_metafile.Width, m_metafile.Height)
             'Graphicsオブジェクトの作成
-            Dim g As Graphics = Graphics.FromImage(adl)
+            Dim g As Graphics = Graphics.FromImage(postpaidMark)
 
             '補間方法として高品質双三次補間を指定する
             g.InterpolationMode = InterpolationMode.HighQualityBicubic
             '画像を描画する
-            g.DrawImage(adk, 0, 0, adl.Width, adl.Height)
+            g.DrawImage(m_metafile, 0, 0, postpaidMark.Width, postpaidMark.Height)
             g.Dispose()
         End If
 
-        pbx_postpaid.Image = adl
+        pbx_postpaid.Image = postpaidMark
         pbx_postpaid.Refresh()
 
-        ' Every handler follows the same pattern: it calls K() only while adq is False, and it
-        ' sets adq to True first.
-        If Not adq Then
-            adq = True
-            K()
+        ' Every handler follows the same pattern: it calls RefreshPreview() only while isModified is
+        ' False, and it sets isModified to True first.
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
 
     End Sub
 
     ''' <summary>set radio button checked.</summary>
     ''' <param name="index">rabio button index.</param>
-    Private Sub W(ByVal index As Integer)
+    Private Sub SetPostpaidRadio(ByVal index As Integer)
         ' -1 only unchecks postpaid printing. Indexes 0 to 4 use the same codes as the stored mark
         ' setting. Any other index enables the checkbox but selects nothing.
         If index = -1 Then
@@ -262,7 +262,7 @@ Partial Public Class FormDmPostCard
 
             gbx_postpaid.Enabled = True
 
-            pbx_postpaid.Image = adl
+            pbx_postpaid.Image = postpaidMark
         Else
             gbx_postpaid.Enabled = False
 
@@ -270,23 +270,24 @@ Partial Public Class FormDmPostCard
         End If
 
         ' If no radio button is selected yet, checking rbtn_postpaid_1 raises its own
-        ' CheckedChanged, and that handler calls K(). Only the other branch calls K() directly.
+        ' CheckedChanged, and that handler calls RefreshPreview(). Only the other branch calls
+        ' RefreshPreview() directly.
         If Not (rbtn_postpaid_1.Checked OrElse rbtn_postpaid_2.Checked OrElse rbtn_postpaid_3.Checked OrElse
                 rbtn_postpaid_4.Checked OrElse rbtn_postpaid_org.Checked) Then
             rbtn_postpaid_1.Checked = True
         Else
-            If Not adq Then
-                adq = True
-                K()
+            If Not isModified Then
+                isModified = True
+                RefreshPreview()
             End If
         End If
 
     End Sub
 
     Private Sub cbx_line_divide_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbx_line_divide.CheckedChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
@@ -294,67 +295,67 @@ Partial Public Class FormDmPostCard
 
         pnl_clinic.Enabled = cbx_clinic.Checked
 
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     Private Sub updown_postcode_y_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_postcode_y.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     Private Sub updown_postcode_x_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_postcode_x.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     Private Sub updown_addr_y_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_addr_y.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     Private Sub updown_addr_x_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_addr_x.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     Private Sub updown_dm_y_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_dm_y.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     Private Sub updown_dm_x_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_dm_x.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
 
     Private Sub updown_clinic_y_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_clinic_y.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
 
     Private Sub updown_clinic_x_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updown_clinic_x.ValueChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
@@ -372,65 +373,66 @@ Partial Public Class FormDmPostCard
         If ofd.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return
 
         Dim fn As String = IO.Path.GetFileName(ofd.FileName)
-        ' Only the listed extensions are accepted. ado is set before the file is read, and the
+        ' Only the listed extensions are accepted. settingText is set before the file is read, and the
         ' Metafile test depends on it.
         If fn.EndsWith(ap.fyx(), StringComparison.CurrentCultureIgnoreCase) OrElse fn.EndsWith(ap.fyy(), StringComparison.CurrentCultureIgnoreCase) OrElse
             fn.EndsWith(ap.fyz(), StringComparison.CurrentCultureIgnoreCase) OrElse fn.EndsWith(ap.fza(), StringComparison.CurrentCultureIgnoreCase) OrElse
             fn.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
-            ado = fn
+            settingText = fn
         Else
-            ap.W(ap.hln, ap.exz, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ap.Show(ap.hln, ap.exz, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return
         End If
 
         Dim img = Global.W.CommonModule.GetImageDataBytes(ofd.FileName)
-        adn = img
+        settingImage = img
 
-        If adn IsNot Nothing Then
+        If settingImage IsNot Nothing Then
             Dim cv As New ImageConverter()
-            If ado.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
+            If settingText.EndsWith(ap.fzh(), StringComparison.CurrentCultureIgnoreCase) Then
                 'Metafileの生成
-                adk = CType(cv.ConvertFrom(adn), Imaging.Metafile)
+                m_metafile = CType(cv.ConvertFrom(settingImage), Imaging.Metafile)
 
                 '描画用領域
-                Dim nbm As New Bitmap(adk.Width, adk.Height)
+                Dim nbm As New Bitmap(m_metafile.Width, m_metafile.Height)
                 'Graphicsオブジェクトの生成
                 Dim g As Graphics = Graphics.FromImage(nbm)
 
                 Try
                     g.InterpolationMode = InterpolationMode.HighQualityBicubic
-                    g.DrawImage(adk, 0, 0, nbm.Width, nbm.Height)
+                    g.DrawImage(m_metafile, 0, 0, nbm.Width, nbm.Height)
                     g.Dispose()
                 Finally
                     If g IsNot Nothing Then
                         g.Dispose()
                     End If
                 End Try
-                adl = nbm
+                postpaidMark = nbm
             Else
-                adl = CType(cv.ConvertFrom(adn), Bitmap)
+                postpaidMark = CType(cv.ConvertFrom(settingImage), Bitmap)
             End If
         End If
 
-        pbx_postpaid.Image = adl
+        pbx_postpaid.Image = postpaidMark
         pbx_postpaid.Refresh()
 
-        ' This call to K() does not check adq, so it runs even while other updates are suppressed.
-        K()
+        ' This call to RefreshPreview() does not check isModified, so it runs even while other
+        ' updates are suppressed.
+        RefreshPreview()
 
     End Sub
 
     Private Sub cbx_postcode_cap_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbx_postcode_cap.CheckedChanged
-        If Not adq Then
-            adq = True
-            K()
+        If Not isModified Then
+            isModified = True
+            RefreshPreview()
         End If
     End Sub
 
     ''' <summary>
     ''' フォーカス時に入力値を全選択
     ''' </summary>
-    Private Sub adv(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpDown_SelectAll(ByVal sender As Object, ByVal e As EventArgs)
         Dim ud As NumericUpDown = CType(sender, NumericUpDown)
         ud.Select(0, ud.Text.Length)
     End Sub
@@ -438,7 +440,7 @@ Partial Public Class FormDmPostCard
     ''' <summary>
     ''' Enterイベント
     ''' </summary>
-    Private Sub adu(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub UpDown_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
 
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
@@ -465,7 +467,7 @@ Partial Public Class FormDmPostCard
             sqlCmd.Transaction = sqlConnection1.BeginTransaction()
             Try
                 ' 設定データ
-                If rbtn_postpaid_org.Checked AndAlso adn IsNot Nothing Then sqlCmd.Parameters.Add(ap.ibb, SqlDbType.Binary, adn.Length).Value = adn
+                If rbtn_postpaid_org.Checked AndAlso settingImage IsNot Nothing Then sqlCmd.Parameters.Add(ap.ibb, SqlDbType.Binary, settingImage.Length).Value = settingImage
                 sqlCmd.CommandText = CreateSettingSql()
                 If sqlCmd.CommandText <> "" Then
                     sqlCmd.ExecuteNonQuery()
@@ -481,7 +483,7 @@ Partial Public Class FormDmPostCard
                 blnResult = True
             Catch ex As Exception
                 sqlCmd.Transaction.Rollback()
-                ap.W(ex.Message)
+                ap.Show(ex.Message)
                 blnResult = False
             End Try
 
@@ -518,19 +520,19 @@ Partial Public Class FormDmPostCard
         End If
 
         '設定データ
-        stb.Append(ap.W(ap.bgc, ClsConst.MST_PRT_SETTING, ap.dwy))
-        stb.Append(ap.W(ap.iav, CStr(postPaid)))
+        stb.Append(ap.Concat(ap.bgc, ClsConst.MST_PRT_SETTING, ap.dwy))
+        stb.Append(ap.Concat(ap.iav, CStr(postPaid)))
 
-        If rbtn_postpaid_org.Checked AndAlso adn IsNot Nothing Then
+        If rbtn_postpaid_org.Checked AndAlso settingImage IsNot Nothing Then
             ' Single quotes in the file name are doubled because the name goes into the statement
             ' as a literal.
-            stb.Append(ap.W(ap.iaw, ado.Replace("'", "''"), ap.bcr()))
+            stb.Append(ap.Concat(ap.iaw, settingText.Replace("'", "''"), ap.bcr()))
             stb.Append(ap.iax())
         End If
 
-        stb.Append(ap.W(ap.iay, CStr(If(cbx_line_divide.Checked, 1, 0))))
-        stb.Append(ap.W(ap.iaz, CStr(If(cbx_clinic.Checked, 1, 0))))
-        stb.Append(ap.W(ap.iba, CStr(If(cbx_postcode_cap.Checked, 1, 0))))
+        stb.Append(ap.Concat(ap.iay, CStr(If(cbx_line_divide.Checked, 1, 0))))
+        stb.Append(ap.Concat(ap.iaz, CStr(If(cbx_clinic.Checked, 1, 0))))
+        stb.Append(ap.Concat(ap.iba, CStr(If(cbx_postcode_cap.Checked, 1, 0))))
 
         stb.Append(ap.bcv())
 
@@ -545,7 +547,7 @@ Partial Public Class FormDmPostCard
 
         Dim stb As New StringBuilder
 
-        stb.Append(ap.W(ap.bgc, ClsConst.MST_PRT_POS, ap.dwy))
+        stb.Append(ap.Concat(ap.bgc, ClsConst.MST_PRT_POS, ap.dwy))
         ' The X and Y values are joined into the statement text as decimal strings, not as
         ' parameters.
         stb.Append(ap.iar & updown_postcode_x.Value & ap.dys & updown_postcode_y.Value & ap.bcr)
@@ -561,13 +563,13 @@ Partial Public Class FormDmPostCard
     Private Sub btn_print_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_print.Click
         Global.W.CommonModule.EraseNotice()
 
-        ' adi is passed to the print-settings dialog, which is shown modally over this form.
-        Using frm As New DialogDmPrtSetting(adi)
+        ' _vsrPreview is passed to the print-settings dialog, which is shown modally over this form.
+        Using frm As New DialogDmPrtSetting(_vsrPreview)
             frm.ShowDialog(Me)
         End Using
     End Sub
 
-    Private Sub adr(ByVal sender As Object, ByVal e As C1.C1Report.ReportEventArgs)
+    Private Sub Report_ReportError(ByVal sender As Object, ByVal e As C1.C1Report.ReportEventArgs)
     End Sub
 
 #End Region

@@ -77,7 +77,7 @@ Partial Public Class FormDmPostCard
             settingText = CStr(getDataTable.AsEnumerable().ElementAtOrDefault(0)(StrRes.ColSettingText))
             settingImage = CType(getDataTable.Rows(0)(StrRes.ColSettingImage), Byte())
         End If
-        InitSettings()
+        LoadSettings()
         ' This must come before CreateDummyData, which writes its sample values into this layout.
         _vsrLayout.Load(layoutFile, StrRes.ReportName)
         CreateDummyData()
@@ -88,7 +88,7 @@ Partial Public Class FormDmPostCard
         AddHandler cbx_line_divide.KeyPress, AddressOf Common.Control_KeyPress
         AddHandler cbx_clinic.KeyPress, AddressOf Common.Control_KeyPress
         ' Handlers are attached only after the first preview is built, so values set earlier in
-        ' Load never raise UpDown_ValueChanged.
+        ' Load never raise UpDown_SelectAll.
         SetControlEvents()
     End Sub
 
@@ -103,35 +103,35 @@ Partial Public Class FormDmPostCard
     ''' </summary>
     Private Sub SetControlEvents()
         AddHandler updown_postcode_y.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_postcode_y.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_postcode_y.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_postcode_y.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_postcode_y.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_postcode_x.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_postcode_x.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_postcode_x.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_postcode_x.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_postcode_x.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_addr_y.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_addr_y.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_addr_y.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_addr_y.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_addr_y.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_addr_x.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_addr_x.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_addr_x.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_addr_x.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_addr_x.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_dm_y.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_dm_y.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_dm_y.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_dm_y.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_dm_y.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_dm_x.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_dm_x.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_dm_x.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_dm_x.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_dm_x.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_clinic_y.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_clinic_y.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_clinic_y.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_clinic_y.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_clinic_y.KeyDown, AddressOf UpDown_KeyDown
         AddHandler updown_clinic_x.Enter, AddressOf Common.ChangeControlBackColor_Enter
-        AddHandler updown_clinic_x.ValueChanged, AddressOf UpDown_ValueChanged
+        AddHandler updown_clinic_x.ValueChanged, AddressOf UpDown_SelectAll
         AddHandler updown_clinic_x.Leave, AddressOf Common.ChangeControlBackColor_Leave
         AddHandler updown_clinic_x.KeyDown, AddressOf UpDown_KeyDown
     End Sub
