@@ -343,9 +343,9 @@ Public Class PreventionMasterTests
     Public Sub PrtSetting_StyleAndFilariaComments_StopAtHiddenText()
         Sql("DELETE FROM MST_PRT_SETTING; DELETE FROM MST_PRT_POS")
         Sql("INSERT INTO MST_PRT_POS (sLocations) VALUES ('2,-1')")
-        ' The style dialog's combo items are hidden text: its InitializeComponent (aaa) stops.
+        ' The style dialog's combo items are hidden text: its InitializeComponent stops.
         Dim met = Run("btn_YoyakuShochi6_Click", GetType(FormPvntPrtSetting), "btn_prt_setting", Nothing)
-        Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntPrtStyle.aaa"))
+        Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntPrtStyle.InitializeComponent"))
         met = Run("btn_YoyakuShochi6_Click", GetType(FormPvntPrtSetting), "btn_fila_co", Nothing)
         Assert.Contains(met, Function(m) m.StartsWith("ArgumentNullException at ValdaVik.DialogPvntPrtFilaKensaCo.InitializeComponent"))
         Assert.Equal({"2,-1"}, Names("SELECT sLocations FROM MST_PRT_POS"))
