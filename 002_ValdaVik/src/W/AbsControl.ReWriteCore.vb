@@ -4,7 +4,7 @@ Partial Module AbsControl
     Partial Friend Class ReWriteCore
 
         ' 印字データを行ごとに PrintData へ展開
-        Friend Shared Sub vaw(ByRef strText As String)
+        Friend Shared Sub MakePrintData(ByRef strText As String)
             Dim lines() As String = Split(strText, vbCrLf)
 
             ReDim PrintData(UBound(lines))
@@ -16,7 +16,7 @@ Partial Module AbsControl
         End Sub
 
         ' 有効ラインの設定 (文字のある行だけ有効)
-        Friend Shared Sub Ћ(ByRef PData() As PrintData_TG)
+        Friend Shared Sub SetEnabledLines(ByRef PData() As PrintData_TG)
             For i As Integer = 0 To UBound(PData)
                 PData(i).Enabled = Len(PData(i).Dat) > 0
             Next

@@ -172,7 +172,7 @@ Partial Module AbsControl
 
     '2008/12/11 ver3.00 取消なし文字比比 ↓↓↓↓
     Public Sub getPrintData(ByRef strText As String)
-        ReWriteCore.vaw(strText)
+        ReWriteCore.MakePrintData(strText)
     End Sub
     '2008/12/11 ver3.00 取消なし文字比比 ↑↑↑↑
 
@@ -181,7 +181,7 @@ Partial Module AbsControl
     End Sub
 
     Public Sub setPrintLineEnabled(ByRef PData() As PrintData_TG)
-        ReWriteCore.Ћ(PData)
+        ReWriteCore.SetEnabledLines(PData)
     End Sub
     Public Function getPrintExeData(ByRef Dst() As Byte, ByRef PData As PrintData_TG) As Short
         Return ReWriteCore.MakePrintExeData(Dst, PData)
