@@ -42,7 +42,7 @@ Partial Class DialogPetCharacterAddEdit
                         Return "name"
                     End Get
                 End Property
-                Friend Shared ReadOnly Property PurchaseNo() As String
+                Friend Shared ReadOnly Property DispOrder() As String
                     Get
                         Return "disp_order"
                     End Get

@@ -89,7 +89,7 @@ Public Class DialogPetCharacterAddEdit
             row.Item(Constant.DB7.Column.Name) = Me.tbx_name.Text
             ' The sequence number counts rows already under this kind, so this must run before
             ' Rows.Add or the new row would count itself; four existing rows give 5.
-            row.Item(Constant.DB7.Column.PurchaseNo) = Me.dt_character.Select(Constant.DB7.Column.PetKindID & " = " & Me.kind_id).Count + 1
+            row.Item(Constant.DB7.Column.DispOrder) = Me.dt_character.Select(Constant.DB7.Column.PetKindID & " = " & Me.kind_id).Count + 1
             Me.dt_character.Rows.Add(row)
         Else
             '** 編集モードの場合 **
