@@ -23,8 +23,7 @@ Public Class DialogPvntKyokenCo
 
     Private Sub iniDisp()
         Try
-            Dim da As New SqlClient.SqlDataAdapter(My.Resources.PvntKyokenDisp & DB.MST_PRT_SETTING, ClsConst.CONN_STR_1)
-            Using da
+            Using da As New SqlClient.SqlDataAdapter(My.Resources.PvntKyokenDisp & DB.MST_PRT_SETTING, ClsConst.CONN_STR_1)
                 da.Fill(dt_prt_type)
             End Using
 

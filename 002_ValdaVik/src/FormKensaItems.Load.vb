@@ -45,16 +45,14 @@ Partial Public Class FormKensaItems
     Private Sub LoadData()
         ' blood_exam_item_tmp decides whether the temporary or the master item table is loaded.
         ' The same table is later edited in place by the dialogs.
-        Dim da As New SqlDataAdapter(global_cls.SqlIS.GetSelectSQL() & _
+        Using da As New SqlDataAdapter(global_cls.SqlIS.GetSelectSQL() & _
                         If(Me.blood_exam_item_tmp, KensaConst.TMP_BLOOD_EXAM_ITEM, KensaConst.MST_BLOOD_EXAM_ITEM), KensaConst.CONNECTION_STRING)
-        Using da
 
             da.Fill(Me.blood_exam_item)
         End Using
 
-        Dim da1 As New SqlDataAdapter(global_cls.SqlIS.GetSelectSQL() & _
+        Using da1 As New SqlDataAdapter(global_cls.SqlIS.GetSelectSQL() & _
                          KensaConst.MST_BLOOD_EXAM_USER, KensaConst.CONNECTION_STRING)
-        Using da1
             da1.Fill(Me.blood_exam_user)
         End Using
         CommonModule.SetC1FlexGridBase(Me.c1fg_kensa_items)

@@ -228,8 +228,7 @@ Partial Public Class FormKensaItems
     ''' and skips the reset.
     ''' </summary>
     Private Sub ClearTmpBloodExamItem()
-        Dim conn As New SqlConnection(W.ClsConst.CONN_STR_1)
-        Using conn
+        Using conn As New SqlConnection(W.ClsConst.CONN_STR_1)
             Dim comm As SqlCommand = conn.CreateCommand()
             conn.Open()
             Try
