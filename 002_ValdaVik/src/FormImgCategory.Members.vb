@@ -271,13 +271,9 @@ Partial Class FormImgCategory
     Protected Overrides Sub OnLoad(e As EventArgs)
         aln_dt_category = dt_ctg
         dt_category = dt_ctg
-        afe = dt_ctg
         aln_dt_large_grp = dt_large_grp
-        aff = dt_large_grp
         aln_dt_small_grp = dt_small_grp
-        afg = dt_small_grp
         aln_dt_other_grp = dt_other_grp
-        afh = dt_other_grp
         MyBase.OnLoad(e)
     End Sub
 

@@ -46,17 +46,17 @@ Partial Public Class FormImgCategory
                 Dim _grp_small_id As Integer = CInt(.Item(.Row, CStr(Global.W.ap.fux())))
 
                 '削除対象の小分類情報を取得して削除する
-                Dim _dr_small As DataRow = afg.Select(CStr(Global.W.ap.hhw()) & _grp_small_id)(0)
-                afg.Rows.Remove(_dr_small)
+                Dim _dr_small As DataRow = dt_small_grp.Select(CStr(Global.W.ap.hhw()) & _grp_small_id)(0)
+                dt_small_grp.Rows.Remove(_dr_small)
 
                 Dim rows() As DataRow
                 '削除対象の小分類を持っているその他情報を削除する
-                For Each _dr_other As DataRow In afh.Select(CStr(Global.W.ap.hhw()) & _grp_small_id)
-                    afh.Rows.Remove(_dr_other)
+                For Each _dr_other As DataRow In dt_other_grp.Select(CStr(Global.W.ap.hhw()) & _grp_small_id)
+                    dt_other_grp.Rows.Remove(_dr_other)
                 Next
 
                 'グループ番号を振りなおす
-                rows = afg.Select(CStr(Global.W.ap.hih()) & _grp_large_id, CStr(Global.W.ap.hii()))
+                rows = dt_small_grp.Select(CStr(Global.W.ap.hih()) & _grp_large_id, CStr(Global.W.ap.hii()))
                 For i As Integer = 0 To rows.Count() - 1
                     rows(i)(CStr(Global.W.ap.hgy())) = i + 1
                 Next
@@ -111,9 +111,9 @@ Partial Public Class FormImgCategory
             ' written so they stay in step.
             For i As Integer = .Rows.Fixed To .Rows.Count - 1
                 Dim _small_id As Integer = CInt(.Item(i, CStr(Global.W.ap.fux())))
-                ' Select(...)(0) throws if no afg row matches the ID, so every grid row must have
-                ' a matching row in afg.
-                afg.Select(CStr(Global.W.ap.hhw()) & _small_id)(0)(CStr(Global.W.ap.hgy())) = i_grp
+                ' Select(...)(0) throws if no dt_small_grp row matches the ID, so every grid row must have
+                ' a matching row in dt_small_grp.
+                dt_small_grp.Select(CStr(Global.W.ap.hhw()) & _small_id)(0)(CStr(Global.W.ap.hgy())) = i_grp
                 .Item(i, CStr(Global.W.ap.fuz())) = i_grp
                 i_grp += 1
             Next
@@ -126,7 +126,7 @@ Partial Public Class FormImgCategory
         c1fg_other_grp.BeginUpdate()
         ' Rows are sorted by the same column that is read back as _grp_no, so the grid shows them
         ' in group-number order.
-        For Each _dr As DataRow In afh.Select(CStr(Global.W.ap.hhw()) & grp_small_id, CStr(Global.W.ap.hgq()))
+        For Each _dr As DataRow In dt_other_grp.Select(CStr(Global.W.ap.hhw()) & grp_small_id, CStr(Global.W.ap.hgq()))
             Dim _other_id As Integer = CInt(_dr(CStr(Global.W.ap.hgr())))
             ' A DBNull name is shown as an empty string rather than making CStr throw.
             Dim _other_nm As String = If(IsDBNull(_dr(CStr(Global.W.ap.hgt()))), "", CStr(_dr(CStr(Global.W.ap.hgt()))))
@@ -157,7 +157,7 @@ Partial Public Class FormImgCategory
         '中分類ID
         Dim grp_small_id As Integer = CInt(c1fg_small_grp.Item(c1fg_small_grp.Row, CStr(Global.W.ap.fux())))
 
-        If New DialogImgOtherGrpAddEdit(afh, gb_nm1, gb_nm2, gb_nm3, grp_small_id).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If New DialogImgOtherGrpAddEdit(dt_other_grp, gb_nm1, gb_nm2, gb_nm3, grp_small_id).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '通知メッセージ表示
             Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.hib()), Me)
             Call set_other_grp(grp_small_id)
@@ -178,9 +178,9 @@ Partial Public Class FormImgCategory
         '選んだその他ID
         Dim grp_other_id As Integer = CInt(c1fg_other_grp.Item(c1fg_other_grp.Row, CStr(Global.W.ap.fux())))
         '選択されているその他情報を取得
-        Dim _dr As DataRow = afh.Select(CStr(Global.W.ap.hhr()) & grp_other_id)(0)
+        Dim _dr As DataRow = dt_other_grp.Select(CStr(Global.W.ap.hhr()) & grp_other_id)(0)
 
-        If New DialogImgOtherGrpAddEdit(afh, gb_nm1, gb_nm2, gb_nm3, _dr).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If New DialogImgOtherGrpAddEdit(dt_other_grp, gb_nm1, gb_nm2, gb_nm3, _dr).ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             '通知メッセージ表示
             Call Global.W.CommonModule.ShowNotice(CStr(Global.W.ap.hia()), Me)
             ' The row index is kept across the reload so the same position stays selected after
@@ -223,11 +223,11 @@ Partial Public Class FormImgCategory
                 'その他ID
                 Dim _grp_other_id As Integer = CInt(.Item(.Row, CStr(Global.W.ap.fux())))
                 '選択されているその他情報を取得して削除する
-                Dim _dr As DataRow = afh.Select(CStr(Global.W.ap.hhr()) & _grp_other_id)(0)
-                afh.Rows.Remove(_dr)
+                Dim _dr As DataRow = dt_other_grp.Select(CStr(Global.W.ap.hhr()) & _grp_other_id)(0)
+                dt_other_grp.Rows.Remove(_dr)
 
                 'ｸﾞﾙｰﾌﾟ番号を修正
-                Dim rows() As DataRow = afh.Select(CStr(Global.W.ap.hhw()) & _grp_small_id, CStr(Global.W.ap.hhx()))
+                Dim rows() As DataRow = dt_other_grp.Select(CStr(Global.W.ap.hhw()) & _grp_small_id, CStr(Global.W.ap.hhx()))
                 For i As Integer = 0 To rows.Count() - 1
                     rows(i)(CStr(Global.W.ap.hgq())) = i + 1
                 Next
@@ -262,8 +262,8 @@ Partial Public Class FormImgCategory
             Dim i_grp As Integer = 1
             For i As Integer = .Rows.Fixed To .Rows.Count - 1
                 Dim _other_id As Integer = CInt(.Item(i, CStr(Global.W.ap.fux())))
-                ' Every other-grid row must have a matching row in afh, or indexing (0) throws.
-                afh.Select(CStr(Global.W.ap.hhr()) & _other_id)(0)(CStr(Global.W.ap.hgq())) = i_grp
+                ' Every other-grid row must have a matching row in dt_other_grp, or indexing (0) throws.
+                dt_other_grp.Select(CStr(Global.W.ap.hhr()) & _other_id)(0)(CStr(Global.W.ap.hgq())) = i_grp
                 .Item(i, CStr(Global.W.ap.fuz())) = i_grp
                 i_grp += 1
             Next
@@ -332,7 +332,7 @@ Partial Public Class FormImgCategory
     Private Function get_category_sql() As String
         Dim sb As New System.Text.StringBuilder
         ' Rows are ordered by the same column that is read as _grp_no.
-        For Each _dr As DataRow In afe.Select(Nothing, CStr(Global.W.ap.hhm()))
+        For Each _dr As DataRow In dt_ctg.Select(Nothing, CStr(Global.W.ap.hhm()))
             Dim _id As Integer = CInt(_dr(CStr(Global.W.ap.hhh())))
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hhn())))
             Dim _grp_no As Integer = CInt(_dr(CStr(Global.W.ap.hhm())))
@@ -356,7 +356,7 @@ Partial Public Class FormImgCategory
     '大分類マスタ登録SQL作成
     Private Function get_large_grp_sql() As String
         Dim sb As New System.Text.StringBuilder
-        For Each _dr As DataRow In aff.Select(Nothing, CStr(Global.W.ap.hhf()))
+        For Each _dr As DataRow In dt_large_grp.Select(Nothing, CStr(Global.W.ap.hhf()))
             Dim _id As Integer = CInt(_dr(CStr(Global.W.ap.hgz())))
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hhg())))
             Dim _category_id As Integer = CInt(_dr(CStr(Global.W.ap.hhh())))
@@ -379,7 +379,7 @@ Partial Public Class FormImgCategory
     '中分類マスタ登録SQL作成
     Private Function get_small_grp_sql() As String
         Dim sb As New System.Text.StringBuilder
-        For Each _dr As DataRow In afg.Select(Nothing, CStr(Global.W.ap.hgy()))
+        For Each _dr As DataRow In dt_small_grp.Select(Nothing, CStr(Global.W.ap.hgy()))
             Dim _id As Integer = CInt(_dr(CStr(Global.W.ap.hgs())))
             Dim _large_id As Integer = CInt(_dr(CStr(Global.W.ap.hgz())))
             Dim _nm As String = CStr(_dr(CStr(Global.W.ap.hha())))
@@ -402,7 +402,7 @@ Partial Public Class FormImgCategory
     '商品分類その他マスタ登録SQL作成
     Private Function get_other_grp_sql() As String
         Dim sb As New System.Text.StringBuilder
-        For Each _dr As DataRow In afh.Select(Nothing, CStr(Global.W.ap.hgq()))
+        For Each _dr As DataRow In dt_other_grp.Select(Nothing, CStr(Global.W.ap.hgq()))
             Dim _id As Integer = CInt(_dr(CStr(Global.W.ap.hgr())))
             Dim _small_id As Integer = CInt(_dr(CStr(Global.W.ap.hgs())))
             ' The name must not be DBNull here. CStr of DBNull throws, and that exception rolls
@@ -424,13 +424,6 @@ Partial Public Class FormImgCategory
         Return sb.ToString()
     End Function
 #End Region
-
-    ''' <summary>
-    ''' The save builders pair these tables as afe with MST_IMG_CATEGORY, aff with
-    ''' MST_IMG_LARGE_GRP, afg with MST_IMG_SMALL_GRP and afh with MST_IMG_OTHER_GRP. They are the
-    ''' full source of what is written, so a row removed from them is not written.
-    ''' </summary>
-    Private afe, aff, afg, afh As DataTable
 
     ''' <summary>点数変更flg</summary>
     Private afi As Boolean

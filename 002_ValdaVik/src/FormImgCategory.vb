@@ -37,7 +37,9 @@ Partial Public Class FormImgCategory
     Private dt_ctg As New Data.DataTable
     ''' <summary>
     ''' One table per grid level. Field initializers run before the constructor body, so all four
-    ''' tables already exist when InitializeComponent runs.
+    ''' tables already exist when InitializeComponent runs. The save builders write
+    ''' MST_IMG_CATEGORY, MST_IMG_LARGE_GRP, MST_IMG_SMALL_GRP and MST_IMG_OTHER_GRP from dt_ctg and
+    ''' these three in full, so a row removed from them is not written.
     ''' </summary>
     Private dt_large_grp As New Data.DataTable
     Private dt_small_grp As New Data.DataTable
