@@ -35,10 +35,10 @@ Partial Class DialogSpecPrtStyle
     ''' </summary>
     Private Function CheckShitahanko() As Boolean
         Dim col As String = "shitahanko"
-        If acg Is Nothing OrElse acg.Rows.Count = 0 OrElse col Is Nothing OrElse Not acg.Columns.Contains(col) Then
+        If dt_prt_setting Is Nothing OrElse dt_prt_setting.Rows.Count = 0 OrElse col Is Nothing OrElse Not dt_prt_setting.Columns.Contains(col) Then
             Return False
         End If
-        Return CBool(acg.Rows(0).Item(col))
+        Return CBool(dt_prt_setting.Rows(0).Item(col))
     End Function
 
     Private Sub DisposeBase(ByVal disposing As Boolean)
