@@ -8,11 +8,11 @@ Partial Public Class DialogRyokinFile
     Friend is_imported As Boolean
 
     ''' <summary>CSV　認識データ　総項目数</summary>
-    Private ReadOnly apa As Integer
+    Private ReadOnly csv_item_count As Integer
 
 
     ''' <summary>エクセル　認識データ　総項目数</summary>
-    Private ReadOnly apb As Integer
+    Private ReadOnly excel_item_count As Integer
 
 
 #Region " サブルーチン "
@@ -528,9 +528,9 @@ Partial Public Class DialogRyokinFile
 
         ' Only the first row is counted, so rows must not be empty. Either the Excel or the CSV
         ' column count is accepted; the final result comes from W.
-        If rows(0).ItemArray.Count <> apb AndAlso rows(0).ItemArray.Count <> apa Then
+        If rows(0).ItemArray.Count <> excel_item_count AndAlso rows(0).ItemArray.Count <> csv_item_count Then
 
-            MessageBox.Show(ap.eyg & apb & ap.ewo & apa & ap.eyh &
+            MessageBox.Show(ap.eyg & excel_item_count & ap.ewo & csv_item_count & ap.eyh &
                             rows(0).ItemArray.Count, ap.eyi, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return False
 
