@@ -1,5 +1,5 @@
 ' DialogPvntAntibodyExam: the members its pieces call: column names, messages and SQL pieces, grid
-' styles and kinds, the lists' working tables, the fee lookup, value helpers and disposal.
+' styles and kinds, the fee lookup, value helpers and disposal.
 Imports System.Data.SqlClient
 
 Partial Public Class DialogPvntAntibodyExam
@@ -120,62 +120,9 @@ Partial Public Class DialogPvntAntibodyExam
     End Enum
 
 #End Region
-    ''' <summary>
-    ''' 変更があったか (各一覧で編集すると True)
-    ''' </summary>
-    Private ReadOnly Property hr As Boolean
-        Get
-            Return HasChanges
-        End Get
-    End Property
-
-#Region "OK で実行するSQL (読み込んだ順のテーブル)"
-
-    Private Function M() As String
-        Return GetVitminString()
-    End Function
-
-    Private Function bat() As String
-        Return GetAbtstring()
-    End Function
-
-    Private Function bau() As String
-        Return getAppend()
-    End Function
-
-#End Region
 
 #Region "動物区分の表示"
 
-    ''' <summary>
-    ''' 動物区分の抗体価チェック一覧
-    ''' </summary>
-    Private Sub D(ByVal filter As String)
-        DispVacchkInfo(filter)
-    End Sub
-
-    ''' <summary>
-    ''' 動物区分の料金番号 (0: 抗体検査, 1: 抗体価チェック)
-    ''' </summary>
-    Private Sub hv(ByVal gyoNumber As Integer, ByVal filter As String)
-        setRyokinName(gyoNumber, filter)
-    End Sub
-
-    ''' <summary>
-    ''' 読み込んだマスタを各一覧の作業用テーブルにする
-    ''' </summary>
-    Private Sub SetOriginalTables()
-        DtExmkdOriginal = hk
-        ExaminfoOriginal = ht
-        VacchkOriginal = hu
-        AbtMasterOriginal = hs
-        cs_abt_mark_1 = ho
-        cs_abt_mark_2 = hp
-        cs_abt_mark_3 = hq
-        cs_vacchk_mark_1 = hl
-        cs_vacchk_mark_2 = hm
-        cs_vacchk_mark_3 = hn
-    End Sub
 
 #End Region
 

@@ -271,13 +271,9 @@ Partial Class FormImgCategory
     Protected Overrides Sub OnLoad(e As EventArgs)
         aln_dt_category = dt_ctg
         dt_category = dt_ctg
-        afe = dt_ctg
         aln_dt_large_grp = dt_large_grp
-        aff = dt_large_grp
         aln_dt_small_grp = dt_small_grp
-        afg = dt_small_grp
         aln_dt_other_grp = dt_other_grp
-        afh = dt_other_grp
         MyBase.OnLoad(e)
     End Sub
 
@@ -313,14 +309,6 @@ Partial Class FormImgCategory
 
     Private Sub C1FgInit(ByVal c1fg As C1.Win.C1FlexGrid.C1FlexGrid)
         init_list(c1fg)
-    End Sub
-
-    Private Sub afm(ByVal large_id As Integer)
-        Bind_SmallGrp(large_id)
-    End Sub
-
-    Private Sub Dr(ByVal sender As Object, ByVal e As EventArgs)
-        btn_small_grp_edit_Click(sender, e)
     End Sub
 
 End Class
