@@ -745,7 +745,7 @@ namespace EvviZo
 		public void frm_kensa_addedit_FormClosing(object sender,
 				System.Windows.Forms.FormClosingEventArgs e)
 		{
-			FormConsultHistory.ќ.OnKensaDialogClosing(this, sender, e);
+			FormConsultHistory.Accessors.OnKensaDialogClosing(this, sender, e);
 		}
 
 		private void NyoExamAddEdit_FormClosing(object sender, System.Windows.Forms.FormClosingEventArgs e)

@@ -15,38 +15,38 @@ namespace EvviZo
     {
         private partial class ThumbnailFrame
         {
-            public delegate void kh(object sender, MouseEventArgs e);
+            public delegate void ItemRightClickEventHandler(object sender, MouseEventArgs e);
 
-            public delegate void a(object sender, EventArgs e);
+            public delegate void ItemClickEventHandler(object sender, EventArgs e);
 
-            public delegate void w(object sender, MouseEventArgs e);
+            public delegate void ItemMouseEventHandler(object sender, MouseEventArgs e);
 
             private void OnFramePaint(object sender, PaintEventArgs e)
             {
-                if (tpi)
+                if (highlighted)
                 {
-                    tpa.BackColor = global::w.ac.colorB1;
-                    tpa.BorderColor = global::w.ac.colorB2;
+                    panel.BackColor = global::w.ac.colorB1;
+                    panel.BorderColor = global::w.ac.colorB2;
                 }
                 else
                 {
-                    tpa.BackColor = Color.Transparent;
-                    tpa.BorderColor = Color.Transparent;
+                    panel.BackColor = Color.Transparent;
+                    panel.BorderColor = Color.Transparent;
                 }
             }
 
             private void OnFrameMouseLeave(object sender, EventArgs e)
             {
-                tpi = false;
-                tpa.Invalidate();
+                highlighted = false;
+                panel.Invalidate();
             }
 
             private void OnFrameMouseButton(object sender, MouseEventArgs e)
             {
                 if (e.Button == MouseButtons.Right)
                 {
-                    Jg(this, new EventArgs());
-                    var handler = tpl;
+                    Frame_Click(this, new EventArgs());
+                    var handler = itemRightClickHandler;
                     handler?.Invoke(this, e);
                 }
             }
@@ -57,60 +57,60 @@ namespace EvviZo
                 {
                 }
 
-                internal static void AddItemClick(object owner, a handler)
+                internal static void AddItemClick(object owner, ItemClickEventHandler handler)
                 {
                     var frame = (ThumbnailFrame)owner;
-                    frame.tpj = (a)Delegate.Combine(frame.tpj, handler);
+                    frame.itemClickHandler = (ItemClickEventHandler)Delegate.Combine(frame.itemClickHandler, handler);
                 }
 
-                internal static void RemoveItemClick(object owner, a handler)
+                internal static void RemoveItemClick(object owner, ItemClickEventHandler handler)
                 {
                     var frame = (ThumbnailFrame)owner;
-                    frame.tpj = (a)Delegate.Remove(frame.tpj, handler);
+                    frame.itemClickHandler = (ItemClickEventHandler)Delegate.Remove(frame.itemClickHandler, handler);
                 }
 
-                internal static void AddItemMouse(object owner, w handler)
+                internal static void AddItemMouse(object owner, ItemMouseEventHandler handler)
                 {
                     var frame = (ThumbnailFrame)owner;
-                    frame.tpk = (w)Delegate.Combine(frame.tpk, handler);
+                    frame.itemMouseHandler = (ItemMouseEventHandler)Delegate.Combine(frame.itemMouseHandler, handler);
                 }
 
-                internal static void RemoveItemMouse(object owner, w handler)
+                internal static void RemoveItemMouse(object owner, ItemMouseEventHandler handler)
                 {
                     var frame = (ThumbnailFrame)owner;
-                    frame.tpk = (w)Delegate.Remove(frame.tpk, handler);
+                    frame.itemMouseHandler = (ItemMouseEventHandler)Delegate.Remove(frame.itemMouseHandler, handler);
                 }
 
-                internal static void AddItemRightClick(object owner, kh handler)
+                internal static void AddItemRightClick(object owner, ItemRightClickEventHandler handler)
                 {
                     var frame = (ThumbnailFrame)owner;
-                    frame.tpl = (kh)Delegate.Combine(frame.tpl, handler);
+                    frame.itemRightClickHandler = (ItemRightClickEventHandler)Delegate.Combine(frame.itemRightClickHandler, handler);
                 }
 
-                internal static void RemoveItemRightClick(object owner, kh handler)
+                internal static void RemoveItemRightClick(object owner, ItemRightClickEventHandler handler)
                 {
                     var frame = (ThumbnailFrame)owner;
-                    frame.tpl = (kh)Delegate.Remove(frame.tpl, handler);
+                    frame.itemRightClickHandler = (ItemRightClickEventHandler)Delegate.Remove(frame.itemRightClickHandler, handler);
                 }
 
                 internal static PanelEx GetFrame(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tpa;
+                    return ((ThumbnailFrame)owner).panel;
                 }
 
                 internal static PictureBox GetPicture(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tpb;
+                    return ((ThumbnailFrame)owner).pictureBox;
                 }
 
                 internal static Label GetCaption(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tpc;
+                    return ((ThumbnailFrame)owner).dateLabel;
                 }
 
                 internal static bool GetPerforation(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tpd.Visible;
+                    return ((ThumbnailFrame)owner).perforationLeftPanel.Visible;
                 }
 
                 internal static void SetPerforation(object owner, bool value)
@@ -118,13 +118,13 @@ namespace EvviZo
                     var frame = (ThumbnailFrame)owner;
                     if (value)
                     {
-                        frame.tpd = new Panel();
-                        frame.tpd.Visible = false;
-                        frame.tpd.Size = new Size(checked((int)Math.Round((double)(12f * MDIParentStart.APPSIZE + 1f))), frame.tpb.Height);
-                        frame.tpd.Location = new Point(0, frame.tpb.Top);
-                        frame.tpd.BackColor = Color.FromArgb(64, 64, 64);
-                        frame.tpa.Controls.Add(frame.tpd);
-                        frame.tpd.BringToFront();
+                        frame.perforationLeftPanel = new Panel();
+                        frame.perforationLeftPanel.Visible = false;
+                        frame.perforationLeftPanel.Size = new Size(checked((int)Math.Round((double)(12f * MDIParentStart.APPSIZE + 1f))), frame.pictureBox.Height);
+                        frame.perforationLeftPanel.Location = new Point(0, frame.pictureBox.Top);
+                        frame.perforationLeftPanel.BackColor = Color.FromArgb(64, 64, 64);
+                        frame.panel.Controls.Add(frame.perforationLeftPanel);
+                        frame.perforationLeftPanel.BringToFront();
                         for (int i = 0; i <= 4; i++)
                         {
                             var marker = new Label();
@@ -133,18 +133,18 @@ namespace EvviZo
                             marker.AutoSize = false;
                             marker.BackColor = Color.White;
                             marker.Location = new Point(3, checked((int)Math.Round((double)(6f + 13 * i * MDIParentStart.APPSIZE))));
-                            frame.tpd.Controls.Add(marker);
+                            frame.perforationLeftPanel.Controls.Add(marker);
                             marker.BringToFront();
                         }
 
-                        frame.tpd.Click += frame.Jg;
-                        frame.tpe = new Panel();
-                        frame.tpe.SuspendLayout();
-                        frame.tpe.Size = new Size(checked((int)Math.Round((double)(12f * MDIParentStart.APPSIZE + 1f))), frame.tpb.Height);
-                        frame.tpe.Location = new Point(checked(frame.PNL.Width - frame.tpe.Width), frame.tpb.Top);
-                        frame.tpe.BackColor = Color.FromArgb(64, 64, 64);
-                        frame.tpa.Controls.Add(frame.tpe);
-                        frame.tpe.BringToFront();
+                        frame.perforationLeftPanel.Click += frame.Frame_Click;
+                        frame.perforationRightPanel = new Panel();
+                        frame.perforationRightPanel.SuspendLayout();
+                        frame.perforationRightPanel.Size = new Size(checked((int)Math.Round((double)(12f * MDIParentStart.APPSIZE + 1f))), frame.pictureBox.Height);
+                        frame.perforationRightPanel.Location = new Point(checked(frame.PNL.Width - frame.perforationRightPanel.Width), frame.pictureBox.Top);
+                        frame.perforationRightPanel.BackColor = Color.FromArgb(64, 64, 64);
+                        frame.panel.Controls.Add(frame.perforationRightPanel);
+                        frame.perforationRightPanel.BringToFront();
                         for (int i = 0; i <= 4; i++)
                         {
                             var marker = new Label();
@@ -153,70 +153,70 @@ namespace EvviZo
                             marker.AutoSize = false;
                             marker.BackColor = Color.White;
                             marker.Location = new Point(3, checked((int)Math.Round((double)(6f + 13 * i * MDIParentStart.APPSIZE))));
-                            frame.tpe.Controls.Add(marker);
+                            frame.perforationRightPanel.Controls.Add(marker);
                             marker.BringToFront();
                         }
 
-                        frame.tpe.Click += frame.Jg;
-                        frame.tpd.Visible = true;
-                        frame.tpe.Visible = true;
+                        frame.perforationRightPanel.Click += frame.Frame_Click;
+                        frame.perforationLeftPanel.Visible = true;
+                        frame.perforationRightPanel.Visible = true;
                         Application.DoEvents();
                     }
-                    else if (frame.tpd is not null)
+                    else if (frame.perforationLeftPanel is not null)
                     {
-                        frame.tpd.Visible = false;
-                        frame.tpe.Visible = false;
+                        frame.perforationLeftPanel.Visible = false;
+                        frame.perforationRightPanel.Visible = false;
                         Application.DoEvents();
-                        if (!frame.tpd.IsDisposed)
+                        if (!frame.perforationLeftPanel.IsDisposed)
                         {
-                            foreach (Control child in frame.tpd.Controls)
+                            foreach (Control child in frame.perforationLeftPanel.Controls)
                             {
                                 child.Dispose();
                             }
 
-                            frame.tpd.Dispose();
+                            frame.perforationLeftPanel.Dispose();
                         }
 
-                        if (!frame.tpe.IsDisposed)
+                        if (!frame.perforationRightPanel.IsDisposed)
                         {
-                            foreach (Control child in frame.tpe.Controls)
+                            foreach (Control child in frame.perforationRightPanel.Controls)
                             {
                                 child.Dispose();
                             }
 
-                            frame.tpe.Dispose();
+                            frame.perforationRightPanel.Dispose();
                         }
                     }
                 }
 
                 internal static bool GetMarkVisible(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tpf.Visible;
+                    return ((ThumbnailFrame)owner).markLabel.Visible;
                 }
 
                 internal static void SetMarkVisible(object owner, bool value)
                 {
-                    ((ThumbnailFrame)owner).tpf.Visible = value;
+                    ((ThumbnailFrame)owner).markLabel.Visible = value;
                 }
 
                 internal static string GetKey(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tpg;
+                    return ((ThumbnailFrame)owner).key;
                 }
 
                 internal static void SetKey(object owner, string value)
                 {
-                    ((ThumbnailFrame)owner).tpg = value;
+                    ((ThumbnailFrame)owner).key = value;
                 }
 
                 internal static string GetTag(object owner)
                 {
-                    return ((ThumbnailFrame)owner).tph;
+                    return ((ThumbnailFrame)owner).tag;
                 }
 
                 internal static void SetTag(object owner, string value)
                 {
-                    ((ThumbnailFrame)owner).tph = value;
+                    ((ThumbnailFrame)owner).tag = value;
                 }
 
                 internal static void Clear(object owner)
@@ -224,17 +224,17 @@ namespace EvviZo
                     var frame = (ThumbnailFrame)owner;
                     try
                     {
-                        frame.tpa.Visible = false;
-                        frame.tpb.BackColor = Color.White;
-                        if (frame.tpb.Image is not null)
+                        frame.panel.Visible = false;
+                        frame.pictureBox.BackColor = Color.White;
+                        if (frame.pictureBox.Image is not null)
                         {
-                            frame.tpb.Image.Dispose();
-                            frame.tpb.Image = null;
+                            frame.pictureBox.Image.Dispose();
+                            frame.pictureBox.Image = null;
                         }
 
                         frame.Perforation = false;
-                        frame.tpf.Visible = false;
-                        frame.tpg = "";
+                        frame.markLabel.Visible = false;
+                        frame.key = "";
                     }
                     catch (Exception)
                     {
@@ -243,14 +243,14 @@ namespace EvviZo
 
                 internal static void PerformClick(object owner)
                 {
-                    ((ThumbnailFrame)owner).Jg(owner, new EventArgs());
+                    ((ThumbnailFrame)owner).Frame_Click(owner, new EventArgs());
                 }
             }
         }
 
-        internal partial class ќ
+        internal partial class Accessors
         {
-            public ќ()
+            public Accessors()
             {
             }
 

@@ -1429,7 +1429,7 @@ namespace EvviZo
 		{
 		}
 
-		// Handlers of the dialogs and grids under the obfuscated names the wrappers and ќ use.
+		// Handlers of the dialogs and grids under the obfuscated names the wrappers and Accessors use.
 
 		private void E(object sender, PaintEventArgs e)
 		{

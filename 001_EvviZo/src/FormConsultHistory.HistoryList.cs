@@ -142,12 +142,12 @@ namespace EvviZo
 
 		public static void BeginControlUpdate(Control control)
 		{
-			ќ.SuspendDrawing(control);
+			Accessors.SuspendDrawing(control);
 		}
 
 		public static void EndControlUpdate(Control control)
 		{
-			ќ.ResumeDrawing(control);
+			Accessors.ResumeDrawing(control);
 		}
 
 		private int GetHistoryId(string date, SqlCommand command)

@@ -1222,14 +1222,14 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
             this.perforationLeftPanel = pnl_parfo_L;
             this.perforationRightPanel = pnl_parfo_R;
             this.errorLabel = lbl_err;
-            this.panel.Paint += new global::System.Windows.Forms.PaintEventHandler(this.tpm);
-            this.panel.Leave += new global::System.EventHandler(this.Jz);
+            this.panel.Paint += new global::System.Windows.Forms.PaintEventHandler(this.Panel_Paint);
+            this.panel.Leave += new global::System.EventHandler(this.Panel_Leave);
             // Clicks on the panel, the picture or the date label all select the tile, so the whole
             // tile acts as one target.
             this.panel.Click += new global::System.EventHandler(this.Thumb_Click);
             this.pictureBox.Click += new global::System.EventHandler(this.Thumb_Click);
             this.dateLabel.Click += new global::System.EventHandler(this.Thumb_Click);
-            this.dateLabel.MouseDown += new global::System.Windows.Forms.MouseEventHandler(this.w6);
+            this.dateLabel.MouseDown += new global::System.Windows.Forms.MouseEventHandler(this.DateLabel_MouseDown);
             this.panel.MouseDoubleClick += new global::System.Windows.Forms.MouseEventHandler(this.Thumb_MouseDoubleClick);
             this.pictureBox.MouseDoubleClick += new global::System.Windows.Forms.MouseEventHandler(this.Thumb_MouseDoubleClick);
             this.dateLabel.MouseDoubleClick += new global::System.Windows.Forms.MouseEventHandler(this.Thumb_MouseDoubleClick);

@@ -173,7 +173,7 @@ namespace EvviZo
 			}
 		}
 
-		// ќ.OnKensaDialogClosing: the blood exam's edit saved; no piece writes an edit's changes (without this
+		// Accessors.OnKensaDialogClosing: the blood exam's edit saved; no piece writes an edit's changes (without this
 		// member the call bound to a(object), the list reader a(object))
 		private void a(EvviZo.DialogKensaAddEdit p0)
 		{
@@ -1334,7 +1334,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wu");
 		}
 
-		// ќ.OnKensaDialogClosing
+		// Accessors.OnKensaDialogClosing
 		private bool wug(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wug");
@@ -1346,7 +1346,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wuh");
 		}
 
-		// ќ.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert a(DialogKensaAddEdit, int) builds
+		// Accessors.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert a(DialogKensaAddEdit, int) builds
 		private int wum(EvviZo.DialogKensaAddEdit p0)
 		{
 			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => a(p0, historyId));
@@ -1412,7 +1412,7 @@ namespace EvviZo
 			return getPhpCode(p0);
 		}
 
-		// ќ.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (u), as
+		// Accessors.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (u), as
 		// the other exams' entries open theirs after saving (wa, wc, wQ)
 		private void wwe(int p0, int p1)
 		{

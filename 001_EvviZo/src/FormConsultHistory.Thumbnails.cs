@@ -12,61 +12,61 @@ namespace EvviZo
 		/// </summary>
 		private partial class ThumbnailFrame
 		{
-			internal PanelEx tpa;
-			internal PictureBox tpb;
-			internal Label tpc;
-			internal Panel tpd;
-			internal Panel tpe;
-			internal Label tpf;
-			internal string tpg = "";
-			internal string tph = "";
+			internal PanelEx panel;
+			internal PictureBox pictureBox;
+			internal Label dateLabel;
+			internal Panel perforationLeftPanel;
+			internal Panel perforationRightPanel;
+			internal Label markLabel;
+			internal string key = "";
+			internal string tag = "";
 			// The pointer is over the frame: the frame is drawn highlighted.
-			internal bool tpi;
-			internal a tpj;
-			internal w tpk;
-			internal kh tpl;
+			internal bool highlighted;
+			internal ItemClickEventHandler itemClickHandler;
+			internal ItemMouseEventHandler itemMouseHandler;
+			internal ItemRightClickEventHandler itemRightClickHandler;
 
 			internal string Name = "";
 			internal string DispType = "";
 
 			internal Label LBL_DATE
 			{
-				get { return tpc; }
+				get { return dateLabel; }
 			}
 
 			// The error state: fd has no error label of its own, so it shows or hides the whole frame.
 			internal bool ErrMsg
 			{
-				get { return tpa.Visible; }
-				set { tpa.Visible = value; }
+				get { return panel.Visible; }
+				set { panel.Visible = value; }
 			}
 
 			internal PanelEx PNL
 			{
-				get { return tpa; }
+				get { return panel; }
 			}
 
 			internal PictureBox PBX
 			{
-				get { return tpb; }
+				get { return pictureBox; }
 			}
 
 			internal bool Perforation
 			{
-				get { return tpd != null && Accessors.GetPerforation(this); }
+				get { return perforationLeftPanel != null && Accessors.GetPerforation(this); }
 				set { Accessors.SetPerforation(this, value); }
 			}
 
-			internal void Jg(object sender, EventArgs e)
+			internal void Frame_Click(object sender, EventArgs e)
 			{
-				tpj?.Invoke(this, e);
+				itemClickHandler?.Invoke(this, e);
 			}
 		}
 
 		private partial class Thumbnail
 		{
 			// The selected thumbnail (perforation set by a click) is drawn highlighted.
-			private void tpm(object sender, PaintEventArgs e)
+			private void Panel_Paint(object sender, PaintEventArgs e)
 			{
 				if (perforation)
 				{
@@ -80,13 +80,13 @@ namespace EvviZo
 				}
 			}
 
-			private void Jz(object sender, EventArgs e)
+			private void Panel_Leave(object sender, EventArgs e)
 			{
 				perforation = false;
 				panel.Invalidate();
 			}
 
-			private void w6(object sender, MouseEventArgs e)
+			private void DateLabel_MouseDown(object sender, MouseEventArgs e)
 			{
 				if (e.Button == MouseButtons.Right)
 				{
