@@ -7,823 +7,823 @@ namespace EvviZo
 	public partial class FormConsultHistory : System.Windows.Forms.Form
 	{
 		internal virtual System.Windows.Forms.Label HistoryLabel1 {
-			get { return lsc; }
+			get { return _HistoryLabel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsc = value;
+				_HistoryLabel1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel2 {
-			get { return lsd; }
+			get { return _HistoryLabel2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsd = value;
+				_HistoryLabel2 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel3 {
-			get { return lse; }
+			get { return _HistoryLabel3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lse = value;
+				_HistoryLabel3 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel4 {
-			get { return lsf; }
+			get { return _HistoryLabel4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsf = value;
+				_HistoryLabel4 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel5 {
-			get { return lsg; }
+			get { return _HistoryLabel5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsg = value;
+				_HistoryLabel5 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.GroupBox HistoryGroupBox1 {
-			get { return lsh; }
+			get { return _HistoryGroupBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsh = value;
+				_HistoryGroupBox1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel6 {
-			get { return lsi; }
+			get { return _HistoryLabel6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsi = value;
+				_HistoryLabel6 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel7 {
-			get { return lsj; }
+			get { return _HistoryLabel7; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsj = value;
+				_HistoryLabel7 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel8 {
-			get { return lsk; }
+			get { return _HistoryLabel8; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsk = value;
+				_HistoryLabel8 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel9 {
-			get { return lsl; }
+			get { return _HistoryLabel9; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsl = value;
+				_HistoryLabel9 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel10 {
-			get { return lsm; }
+			get { return _HistoryLabel10; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsm = value;
+				_HistoryLabel10 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel11 {
-			get { return lsn; }
+			get { return _HistoryLabel11; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lsn != null) {
-					lsn.MouseLeave -= dp;
-					lsn.MouseEnter -= dU;
+				if (_HistoryLabel11 != null) {
+					_HistoryLabel11.MouseLeave -= dp;
+					_HistoryLabel11.MouseEnter -= dU;
 				}
 
-				lsn = value;
-				if (lsn != null) {
-					lsn.MouseLeave += dp;
-					lsn.MouseEnter += dU;
+				_HistoryLabel11 = value;
+				if (_HistoryLabel11 != null) {
+					_HistoryLabel11.MouseLeave += dp;
+					_HistoryLabel11.MouseEnter += dU;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel12 {
-			get { return lso; }
+			get { return _HistoryLabel12; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lso = value;
+				_HistoryLabel12 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel13 {
-			get { return lsp; }
+			get { return _HistoryLabel13; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsp = value;
+				_HistoryLabel13 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel14 {
-			get { return lsq; }
+			get { return _HistoryLabel14; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsq = value;
+				_HistoryLabel14 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel15 {
-			get { return lsr; }
+			get { return _HistoryLabel15; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsr = value;
+				_HistoryLabel15 = value;
 			}
 		}
 
 		internal virtual C1.Win.C1Command.C1DockingTabPage HistoryTabPage1 {
-			get { return lss; }
+			get { return _HistoryTabPage1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lss = value;
+				_HistoryTabPage1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.TextBox HistoryTextBox1 {
-			get { return lst; }
+			get { return _HistoryTextBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lst = value;
+				_HistoryTextBox1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.TextBox HistoryTextBox2 {
-			get { return lsu; }
+			get { return _HistoryTextBox2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lsu != null) {
-					lsu.KeyPress -= w4;
-					lsu.Leave -= yF;
-					lsu.Enter -= yg;
+				if (_HistoryTextBox2 != null) {
+					_HistoryTextBox2.KeyPress -= w4;
+					_HistoryTextBox2.Leave -= yF;
+					_HistoryTextBox2.Enter -= yg;
 				}
 
-				lsu = value;
-				if (lsu != null) {
-					lsu.KeyPress += w4;
-					lsu.Leave += yF;
-					lsu.Enter += yg;
+				_HistoryTextBox2 = value;
+				if (_HistoryTextBox2 != null) {
+					_HistoryTextBox2.KeyPress += w4;
+					_HistoryTextBox2.Leave += yF;
+					_HistoryTextBox2.Enter += yg;
 				}
 			}
 		}
 
 		internal virtual C1.Win.C1FlexGrid.C1FlexGrid HistoryGrid1 {
-			get { return lsv; }
+			get { return _HistoryGrid1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lsv != null) {
-					lsv.SelChange -= yc;
+				if (_HistoryGrid1 != null) {
+					_HistoryGrid1.SelChange -= yc;
 				}
 
-				lsv = value;
-				if (lsv != null) {
-					lsv.SelChange += yc;
+				_HistoryGrid1 = value;
+				if (_HistoryGrid1 != null) {
+					_HistoryGrid1.SelChange += yc;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel16 {
-			get { return lsw; }
+			get { return _HistoryLabel16; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsw = value;
+				_HistoryLabel16 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel17 {
-			get { return lsx; }
+			get { return _HistoryLabel17; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsx = value;
+				_HistoryLabel17 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel18 {
-			get { return lsy; }
+			get { return _HistoryLabel18; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lsy = value;
+				_HistoryLabel18 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton1 {
-			get { return lsz; }
+			get { return _HistoryButton1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lsz != null) {
-					lsz.Click -= wj;
+				if (_HistoryButton1 != null) {
+					_HistoryButton1.Click -= wj;
 				}
 
-				lsz = value;
-				if (lsz != null) {
-					lsz.Click += wj;
+				_HistoryButton1 = value;
+				if (_HistoryButton1 != null) {
+					_HistoryButton1.Click += wj;
 				}
 			}
 		}
 
 		internal virtual LabelEx HistoryLabelEx1 {
-			get { return lta; }
+			get { return _HistoryLabelEx1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lta = value;
+				_HistoryLabelEx1 = value;
 			}
 		}
 
 		internal virtual LabelEx HistoryLabelEx2 {
-			get { return ltb; }
+			get { return _HistoryLabelEx2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltb = value;
+				_HistoryLabelEx2 = value;
 			}
 		}
 
 		internal virtual LabelEx HistoryLabelEx3 {
-			get { return ltc; }
+			get { return _HistoryLabelEx3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltc = value;
+				_HistoryLabelEx3 = value;
 			}
 		}
 
 		internal virtual LabelEx HistoryLabelEx4 {
-			get { return ltd; }
+			get { return _HistoryLabelEx4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltd = value;
+				_HistoryLabelEx4 = value;
 			}
 		}
 
 		internal virtual LabelEx HistoryLabelEx5 {
-			get { return lte; }
+			get { return _HistoryLabelEx5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lte != null) {
-					lte.MouseLeave -= y7;
-					lte.MouseEnter -= yQ;
+				if (_HistoryLabelEx5 != null) {
+					_HistoryLabelEx5.MouseLeave -= y7;
+					_HistoryLabelEx5.MouseEnter -= yQ;
 				}
 
-				lte = value;
-				if (lte != null) {
-					lte.MouseLeave += y7;
-					lte.MouseEnter += yQ;
+				_HistoryLabelEx5 = value;
+				if (_HistoryLabelEx5 != null) {
+					_HistoryLabelEx5.MouseLeave += y7;
+					_HistoryLabelEx5.MouseEnter += yQ;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel19 {
-			get { return ltf; }
+			get { return _HistoryLabel19; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltf = value;
+				_HistoryLabel19 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel20 {
-			get { return ltg; }
+			get { return _HistoryLabel20; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltg = value;
+				_HistoryLabel20 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel21 {
-			get { return lth; }
+			get { return _HistoryLabel21; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lth = value;
+				_HistoryLabel21 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel22 {
-			get { return lti; }
+			get { return _HistoryLabel22; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lti = value;
+				_HistoryLabel22 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel23 {
-			get { return ltj; }
+			get { return _HistoryLabel23; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltj = value;
+				_HistoryLabel23 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.TextBox HistoryTextBox3 {
-			get { return ltk; }
+			get { return _HistoryTextBox3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltk = value;
+				_HistoryTextBox3 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel24 {
-			get { return ltl; }
+			get { return _HistoryLabel24; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltl = value;
+				_HistoryLabel24 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Panel HistoryPanel1 {
-			get { return ltm; }
+			get { return _HistoryPanel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltm = value;
+				_HistoryPanel1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.ComboBox HistoryComboBox1 {
-			get { return ltn; }
+			get { return _HistoryComboBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (ltn != null) {
-					ltn.Enter -= yb;
+				if (_HistoryComboBox1 != null) {
+					_HistoryComboBox1.Enter -= yb;
 				}
 
-				ltn = value;
-				if (ltn != null) {
-					ltn.Enter += yb;
+				_HistoryComboBox1 = value;
+				if (_HistoryComboBox1 != null) {
+					_HistoryComboBox1.Enter += yb;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Panel HistoryPanel2 {
-			get { return lto; }
+			get { return _HistoryPanel2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lto = value;
+				_HistoryPanel2 = value;
 			}
 		}
 
 		internal virtual LabelEx HistoryLabelEx6 {
-			get { return ltp; }
+			get { return _HistoryLabelEx6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltp = value;
+				_HistoryLabelEx6 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton2 {
-			get { return ltq; }
+			get { return _HistoryButton2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (ltq != null) {
-					ltq.Click -= df;
+				if (_HistoryButton2 != null) {
+					_HistoryButton2.Click -= df;
 				}
 
-				ltq = value;
-				if (ltq != null) {
-					ltq.Click += df;
+				_HistoryButton2 = value;
+				if (_HistoryButton2 != null) {
+					_HistoryButton2.Click += df;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton3 {
-			get { return ltr; }
+			get { return _HistoryButton3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (ltr != null) {
-					ltr.Click -= yW;
+				if (_HistoryButton3 != null) {
+					_HistoryButton3.Click -= yW;
 				}
 
-				ltr = value;
-				if (ltr != null) {
-					ltr.Click += yW;
+				_HistoryButton3 = value;
+				if (_HistoryButton3 != null) {
+					_HistoryButton3.Click += yW;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton4 {
-			get { return lts; }
+			get { return _HistoryButton4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lts != null) {
-					lts.Click -= y8;
+				if (_HistoryButton4 != null) {
+					_HistoryButton4.Click -= y8;
 				}
 
-				lts = value;
-				if (lts != null) {
-					lts.Click += y8;
+				_HistoryButton4 = value;
+				if (_HistoryButton4 != null) {
+					_HistoryButton4.Click += y8;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton5 {
-			get { return ltt; }
+			get { return _HistoryButton5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (ltt != null) {
-					ltt.Click -= yv;
+				if (_HistoryButton5 != null) {
+					_HistoryButton5.Click -= yv;
 				}
 
-				ltt = value;
-				if (ltt != null) {
-					ltt.Click += yv;
+				_HistoryButton5 = value;
+				if (_HistoryButton5 != null) {
+					_HistoryButton5.Click += yv;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel25 {
-			get { return ltu; }
+			get { return _HistoryLabel25; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltu = value;
+				_HistoryLabel25 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Panel HistoryPanel3 {
-			get { return ltv; }
+			get { return _HistoryPanel3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltv = value;
+				_HistoryPanel3 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.GroupBox HistoryGroupBox2 {
-			get { return ltw; }
+			get { return _HistoryGroupBox2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				ltw = value;
+				_HistoryGroupBox2 = value;
 			}
 		}
 
 		internal virtual DropDownButton HistoryDropDownButton1 {
-			get { return ltx; }
+			get { return _HistoryDropDownButton1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (ltx != null) {
-					ltx.MouseClick -= w9;
+				if (_HistoryDropDownButton1 != null) {
+					_HistoryDropDownButton1.MouseClick -= w9;
 				}
 
-				ltx = value;
-				if (ltx != null) {
-					ltx.MouseClick += w9;
+				_HistoryDropDownButton1 = value;
+				if (_HistoryDropDownButton1 != null) {
+					_HistoryDropDownButton1.MouseClick += w9;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton6 {
-			get { return lty; }
+			get { return _HistoryButton6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lty != null) {
-					lty.Click -= d4;
+				if (_HistoryButton6 != null) {
+					_HistoryButton6.Click -= d4;
 				}
 
-				lty = value;
-				if (lty != null) {
-					lty.Click += d4;
+				_HistoryButton6 = value;
+				if (_HistoryButton6 != null) {
+					_HistoryButton6.Click += d4;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton7 {
-			get { return ltz; }
+			get { return _HistoryButton7; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (ltz != null) {
-					ltz.Click -= dC;
+				if (_HistoryButton7 != null) {
+					_HistoryButton7.Click -= dC;
 				}
 
-				ltz = value;
-				if (ltz != null) {
-					ltz.Click += dC;
+				_HistoryButton7 = value;
+				if (_HistoryButton7 != null) {
+					_HistoryButton7.Click += dC;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton8 {
-			get { return lua; }
+			get { return _HistoryButton8; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lua != null) {
-					lua.Click -= yw;
+				if (_HistoryButton8 != null) {
+					_HistoryButton8.Click -= yw;
 				}
 
-				lua = value;
-				if (lua != null) {
-					lua.Click += yw;
+				_HistoryButton8 = value;
+				if (_HistoryButton8 != null) {
+					_HistoryButton8.Click += yw;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.GroupBox HistoryGroupBox3 {
-			get { return lub; }
+			get { return _HistoryGroupBox3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lub = value;
+				_HistoryGroupBox3 = value;
 			}
 		}
 
 		internal virtual PanelEx HistoryPanelEx1 {
-			get { return luc; }
+			get { return _HistoryPanelEx1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luc = value;
+				_HistoryPanelEx1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel26 {
-			get { return lud; }
+			get { return _HistoryLabel26; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lud = value;
+				_HistoryLabel26 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton9 {
-			get { return lue; }
+			get { return _HistoryButton9; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lue != null) {
-					lue.Click -= eQ;
+				if (_HistoryButton9 != null) {
+					_HistoryButton9.Click -= eQ;
 				}
 
-				lue = value;
-				if (lue != null) {
-					lue.Click += eQ;
+				_HistoryButton9 = value;
+				if (_HistoryButton9 != null) {
+					_HistoryButton9.Click += eQ;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel27 {
-			get { return luf; }
+			get { return _HistoryLabel27; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luf = value;
+				_HistoryLabel27 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton10 {
-			get { return lug; }
+			get { return _HistoryButton10; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lug != null) {
-					lug.Click -= yH;
+				if (_HistoryButton10 != null) {
+					_HistoryButton10.Click -= yH;
 				}
 
-				lug = value;
-				if (lug != null) {
-					lug.Click += yH;
+				_HistoryButton10 = value;
+				if (_HistoryButton10 != null) {
+					_HistoryButton10.Click += yH;
 				}
 			}
 		}
 
 		internal virtual DropDownButton HistoryDropDownButton2 {
-			get { return luh; }
+			get { return _HistoryDropDownButton2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (luh != null) {
-					luh.MouseClick -= wx;
-					luh.Click -= yG;
+				if (_HistoryDropDownButton2 != null) {
+					_HistoryDropDownButton2.MouseClick -= wx;
+					_HistoryDropDownButton2.Click -= yG;
 				}
 
-				luh = value;
-				if (luh != null) {
-					luh.MouseClick += wx;
-					luh.Click += yG;
+				_HistoryDropDownButton2 = value;
+				if (_HistoryDropDownButton2 != null) {
+					_HistoryDropDownButton2.MouseClick += wx;
+					_HistoryDropDownButton2.Click += yG;
 				}
 			}
 		}
 
 		internal virtual C1.Win.C1FlexGrid.C1FlexGrid HistoryGrid2 {
-			get { return lui; }
+			get { return _HistoryGrid2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (lui != null) {
-					lui.Paint -= E;
-					lui.BeforeMouseDown -= W;
-					lui.BeforeSelChange -= h;
-					lui.SelChange -= sX;
+				if (_HistoryGrid2 != null) {
+					_HistoryGrid2.Paint -= E;
+					_HistoryGrid2.BeforeMouseDown -= W;
+					_HistoryGrid2.BeforeSelChange -= h;
+					_HistoryGrid2.SelChange -= sX;
 				}
 
-				lui = value;
-				if (lui != null) {
-					lui.Paint += E;
-					lui.BeforeMouseDown += W;
-					lui.BeforeSelChange += h;
-					lui.SelChange += sX;
+				_HistoryGrid2 = value;
+				if (_HistoryGrid2 != null) {
+					_HistoryGrid2.Paint += E;
+					_HistoryGrid2.BeforeMouseDown += W;
+					_HistoryGrid2.BeforeSelChange += h;
+					_HistoryGrid2.SelChange += sX;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Panel HistoryPanel4 {
-			get { return luj; }
+			get { return _HistoryPanel4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luj = value;
+				_HistoryPanel4 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton11 {
-			get { return luk; }
+			get { return _HistoryButton11; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (luk != null) {
-					luk.Click -= gX;
+				if (_HistoryButton11 != null) {
+					_HistoryButton11.Click -= gX;
 				}
 
-				luk = value;
-				if (luk != null) {
-					luk.Click += gX;
+				_HistoryButton11 = value;
+				if (_HistoryButton11 != null) {
+					_HistoryButton11.Click += gX;
 				}
 			}
 		}
 
 		internal virtual System.Windows.Forms.Panel HistoryPanel5 {
-			get { return lul; }
+			get { return _HistoryPanel5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lul = value;
+				_HistoryPanel5 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.GroupBox HistoryGroupBox4 {
-			get { return lum; }
+			get { return _HistoryGroupBox4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lum = value;
+				_HistoryGroupBox4 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.CheckBox HistoryCheckBox1 {
-			get { return lun; }
+			get { return _HistoryCheckBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lun = value;
+				_HistoryCheckBox1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.CheckBox HistoryCheckBox2 {
-			get { return luo; }
+			get { return _HistoryCheckBox2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luo = value;
+				_HistoryCheckBox2 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.CheckBox HistoryCheckBox3 {
-			get { return lup; }
+			get { return _HistoryCheckBox3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lup = value;
+				_HistoryCheckBox3 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel28 {
-			get { return luq; }
+			get { return _HistoryLabel28; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luq = value;
+				_HistoryLabel28 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel29 {
-			get { return lur; }
+			get { return _HistoryLabel29; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lur = value;
+				_HistoryLabel29 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.GroupBox HistoryGroupBox5 {
-			get { return lus; }
+			get { return _HistoryGroupBox5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lus = value;
+				_HistoryGroupBox5 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.RadioButton HistoryRadioButton1 {
-			get { return lut; }
+			get { return _HistoryRadioButton1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lut = value;
+				_HistoryRadioButton1 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.RadioButton HistoryRadioButton2 {
-			get { return luu; }
+			get { return _HistoryRadioButton2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luu = value;
+				_HistoryRadioButton2 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.RadioButton HistoryRadioButton3 {
-			get { return luv; }
+			get { return _HistoryRadioButton3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luv = value;
+				_HistoryRadioButton3 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.RadioButton HistoryRadioButton4 {
-			get { return luw; }
+			get { return _HistoryRadioButton4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luw = value;
+				_HistoryRadioButton4 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.RadioButton HistoryRadioButton5 {
-			get { return lux; }
+			get { return _HistoryRadioButton5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lux = value;
+				_HistoryRadioButton5 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.RadioButton HistoryRadioButton6 {
-			get { return luy; }
+			get { return _HistoryRadioButton6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luy = value;
+				_HistoryRadioButton6 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Panel HistoryPanel6 {
-			get { return luz; }
+			get { return _HistoryPanel6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				luz = value;
+				_HistoryPanel6 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel30 {
-			get { return lva; }
+			get { return _HistoryLabel30; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lva = value;
+				_HistoryLabel30 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Button HistoryButton12 {
-			get { return lvb; }
+			get { return _HistoryButton12; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lvb = value;
+				_HistoryButton12 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel31 {
-			get { return lvc; }
+			get { return _HistoryLabel31; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lvc = value;
+				_HistoryLabel31 = value;
 			}
 		}
 
 		internal virtual C1.Win.C1Command.C1DockingTabPage HistoryTabPage2 {
-			get { return lvd; }
+			get { return _HistoryTabPage2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lvd = value;
+				_HistoryTabPage2 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.GroupBox HistoryGroupBox6 {
-			get { return lve; }
+			get { return _HistoryGroupBox6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lve = value;
+				_HistoryGroupBox6 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.TextBox HistoryTextBox4 {
-			get { return lvf; }
+			get { return _HistoryTextBox4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lvf = value;
+				_HistoryTextBox4 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.TextBox HistoryTextBox5 {
-			get { return lvg; }
+			get { return _HistoryTextBox5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lvg = value;
+				_HistoryTextBox5 = value;
 			}
 		}
 
 		internal virtual System.Windows.Forms.Label HistoryLabel32 {
-			get { return lvh; }
+			get { return _HistoryLabel32; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				lvh = value;
+				_HistoryLabel32 = value;
 			}
 		}
 	}

@@ -204,90 +204,90 @@ namespace EvviZo
 		private Label nyVal05Label;
 		private Label nyVal07Label;
 		private Label nySpgLabel;
-		private System.Windows.Forms.Label lsc;
-		private System.Windows.Forms.Label lsd;
-		private System.Windows.Forms.Label lse;
-		private System.Windows.Forms.Label lsf;
-		private System.Windows.Forms.Label lsg;
-		private System.Windows.Forms.GroupBox lsh;
-		private System.Windows.Forms.Label lsi;
-		private System.Windows.Forms.Label lsj;
-		private System.Windows.Forms.Label lsk;
-		private System.Windows.Forms.Label lsl;
-		private System.Windows.Forms.Label lsm;
-		private System.Windows.Forms.Label lsn;
-		private System.Windows.Forms.Label lso;
-		private System.Windows.Forms.Label lsp;
-		private System.Windows.Forms.Label lsq;
-		private System.Windows.Forms.Label lsr;
-		private C1.Win.C1Command.C1DockingTabPage lss;
-		private System.Windows.Forms.TextBox lst;
-		private System.Windows.Forms.TextBox lsu;
-		private C1.Win.C1FlexGrid.C1FlexGrid lsv;
-		private System.Windows.Forms.Label lsw;
-		private System.Windows.Forms.Label lsx;
-		private System.Windows.Forms.Label lsy;
-		private System.Windows.Forms.Button lsz;
-		private LabelEx lta;
-		private LabelEx ltb;
-		private LabelEx ltc;
-		private LabelEx ltd;
-		private LabelEx lte;
-		private System.Windows.Forms.Label ltf;
-		private System.Windows.Forms.Label ltg;
-		private System.Windows.Forms.Label lth;
-		private System.Windows.Forms.Label lti;
-		private System.Windows.Forms.Label ltj;
-		private System.Windows.Forms.TextBox ltk;
-		private System.Windows.Forms.Label ltl;
-		private System.Windows.Forms.Panel ltm;
-		private System.Windows.Forms.ComboBox ltn;
-		private System.Windows.Forms.Panel lto;
-		private LabelEx ltp;
-		private System.Windows.Forms.Button ltq;
-		private System.Windows.Forms.Button ltr;
-		private System.Windows.Forms.Button lts;
-		private System.Windows.Forms.Button ltt;
-		private System.Windows.Forms.Label ltu;
-		private System.Windows.Forms.Panel ltv;
-		private System.Windows.Forms.GroupBox ltw;
-		private DropDownButton ltx;
-		private System.Windows.Forms.Button lty;
-		private System.Windows.Forms.Button ltz;
-		private System.Windows.Forms.Button lua;
-		private System.Windows.Forms.GroupBox lub;
-		private PanelEx luc;
-		private System.Windows.Forms.Label lud;
-		private System.Windows.Forms.Button lue;
-		private System.Windows.Forms.Label luf;
-		private System.Windows.Forms.Button lug;
-		private DropDownButton luh;
-		private C1.Win.C1FlexGrid.C1FlexGrid lui;
-		private System.Windows.Forms.Panel luj;
-		private System.Windows.Forms.Button luk;
-		private System.Windows.Forms.Panel lul;
-		private System.Windows.Forms.GroupBox lum;
-		private System.Windows.Forms.CheckBox lun;
-		private System.Windows.Forms.CheckBox luo;
-		private System.Windows.Forms.CheckBox lup;
-		private System.Windows.Forms.Label luq;
-		private System.Windows.Forms.Label lur;
-		private System.Windows.Forms.GroupBox lus;
-		private System.Windows.Forms.RadioButton lut;
-		private System.Windows.Forms.RadioButton luu;
-		private System.Windows.Forms.RadioButton luv;
-		private System.Windows.Forms.RadioButton luw;
-		private System.Windows.Forms.RadioButton lux;
-		private System.Windows.Forms.RadioButton luy;
-		private System.Windows.Forms.Panel luz;
-		private System.Windows.Forms.Label lva;
-		private System.Windows.Forms.Button lvb;
-		private System.Windows.Forms.Label lvc;
-		private C1.Win.C1Command.C1DockingTabPage lvd;
-		private System.Windows.Forms.GroupBox lve;
-		private System.Windows.Forms.TextBox lvf;
-		private System.Windows.Forms.TextBox lvg;
-		private System.Windows.Forms.Label lvh;
+		private System.Windows.Forms.Label _HistoryLabel1;
+		private System.Windows.Forms.Label _HistoryLabel2;
+		private System.Windows.Forms.Label _HistoryLabel3;
+		private System.Windows.Forms.Label _HistoryLabel4;
+		private System.Windows.Forms.Label _HistoryLabel5;
+		private System.Windows.Forms.GroupBox _HistoryGroupBox1;
+		private System.Windows.Forms.Label _HistoryLabel6;
+		private System.Windows.Forms.Label _HistoryLabel7;
+		private System.Windows.Forms.Label _HistoryLabel8;
+		private System.Windows.Forms.Label _HistoryLabel9;
+		private System.Windows.Forms.Label _HistoryLabel10;
+		private System.Windows.Forms.Label _HistoryLabel11;
+		private System.Windows.Forms.Label _HistoryLabel12;
+		private System.Windows.Forms.Label _HistoryLabel13;
+		private System.Windows.Forms.Label _HistoryLabel14;
+		private System.Windows.Forms.Label _HistoryLabel15;
+		private C1.Win.C1Command.C1DockingTabPage _HistoryTabPage1;
+		private System.Windows.Forms.TextBox _HistoryTextBox1;
+		private System.Windows.Forms.TextBox _HistoryTextBox2;
+		private C1.Win.C1FlexGrid.C1FlexGrid _HistoryGrid1;
+		private System.Windows.Forms.Label _HistoryLabel16;
+		private System.Windows.Forms.Label _HistoryLabel17;
+		private System.Windows.Forms.Label _HistoryLabel18;
+		private System.Windows.Forms.Button _HistoryButton1;
+		private LabelEx _HistoryLabelEx1;
+		private LabelEx _HistoryLabelEx2;
+		private LabelEx _HistoryLabelEx3;
+		private LabelEx _HistoryLabelEx4;
+		private LabelEx _HistoryLabelEx5;
+		private System.Windows.Forms.Label _HistoryLabel19;
+		private System.Windows.Forms.Label _HistoryLabel20;
+		private System.Windows.Forms.Label _HistoryLabel21;
+		private System.Windows.Forms.Label _HistoryLabel22;
+		private System.Windows.Forms.Label _HistoryLabel23;
+		private System.Windows.Forms.TextBox _HistoryTextBox3;
+		private System.Windows.Forms.Label _HistoryLabel24;
+		private System.Windows.Forms.Panel _HistoryPanel1;
+		private System.Windows.Forms.ComboBox _HistoryComboBox1;
+		private System.Windows.Forms.Panel _HistoryPanel2;
+		private LabelEx _HistoryLabelEx6;
+		private System.Windows.Forms.Button _HistoryButton2;
+		private System.Windows.Forms.Button _HistoryButton3;
+		private System.Windows.Forms.Button _HistoryButton4;
+		private System.Windows.Forms.Button _HistoryButton5;
+		private System.Windows.Forms.Label _HistoryLabel25;
+		private System.Windows.Forms.Panel _HistoryPanel3;
+		private System.Windows.Forms.GroupBox _HistoryGroupBox2;
+		private DropDownButton _HistoryDropDownButton1;
+		private System.Windows.Forms.Button _HistoryButton6;
+		private System.Windows.Forms.Button _HistoryButton7;
+		private System.Windows.Forms.Button _HistoryButton8;
+		private System.Windows.Forms.GroupBox _HistoryGroupBox3;
+		private PanelEx _HistoryPanelEx1;
+		private System.Windows.Forms.Label _HistoryLabel26;
+		private System.Windows.Forms.Button _HistoryButton9;
+		private System.Windows.Forms.Label _HistoryLabel27;
+		private System.Windows.Forms.Button _HistoryButton10;
+		private DropDownButton _HistoryDropDownButton2;
+		private C1.Win.C1FlexGrid.C1FlexGrid _HistoryGrid2;
+		private System.Windows.Forms.Panel _HistoryPanel4;
+		private System.Windows.Forms.Button _HistoryButton11;
+		private System.Windows.Forms.Panel _HistoryPanel5;
+		private System.Windows.Forms.GroupBox _HistoryGroupBox4;
+		private System.Windows.Forms.CheckBox _HistoryCheckBox1;
+		private System.Windows.Forms.CheckBox _HistoryCheckBox2;
+		private System.Windows.Forms.CheckBox _HistoryCheckBox3;
+		private System.Windows.Forms.Label _HistoryLabel28;
+		private System.Windows.Forms.Label _HistoryLabel29;
+		private System.Windows.Forms.GroupBox _HistoryGroupBox5;
+		private System.Windows.Forms.RadioButton _HistoryRadioButton1;
+		private System.Windows.Forms.RadioButton _HistoryRadioButton2;
+		private System.Windows.Forms.RadioButton _HistoryRadioButton3;
+		private System.Windows.Forms.RadioButton _HistoryRadioButton4;
+		private System.Windows.Forms.RadioButton _HistoryRadioButton5;
+		private System.Windows.Forms.RadioButton _HistoryRadioButton6;
+		private System.Windows.Forms.Panel _HistoryPanel6;
+		private System.Windows.Forms.Label _HistoryLabel30;
+		private System.Windows.Forms.Button _HistoryButton12;
+		private System.Windows.Forms.Label _HistoryLabel31;
+		private C1.Win.C1Command.C1DockingTabPage _HistoryTabPage2;
+		private System.Windows.Forms.GroupBox _HistoryGroupBox6;
+		private System.Windows.Forms.TextBox _HistoryTextBox4;
+		private System.Windows.Forms.TextBox _HistoryTextBox5;
+		private System.Windows.Forms.Label _HistoryLabel32;
 		private Panel _PanelConsultHistory1;
 		private Panel _PanelSeparater20;
 		private Panel _PanelDtaBase;
@@ -1135,8 +1135,8 @@ namespace EvviZo
 			kenTab.SuspendLayout();
 			kenTabPage7.SuspendLayout();
 			kenTabPage8.SuspendLayout();
-			lss.SuspendLayout();
-			lvd.SuspendLayout();
+			_HistoryTabPage1.SuspendLayout();
+			_HistoryTabPage2.SuspendLayout();
 			graphPanel.SuspendLayout();
 			infoMaxCheckPanel.SuspendLayout();
 			fkHistoryPanel.SuspendLayout();
@@ -1164,22 +1164,22 @@ namespace EvviZo
 			nyHistoryPanel.SuspendLayout();
 			((ISupportInitialize)nyGrid).BeginInit();
 			panel8.SuspendLayout();
-			lsh.SuspendLayout();
-			((ISupportInitialize)lsv).BeginInit();
-			ltm.SuspendLayout();
-			lto.SuspendLayout();
-			ltv.SuspendLayout();
-			ltw.SuspendLayout();
-			lub.SuspendLayout();
-			luc.SuspendLayout();
+			_HistoryGroupBox1.SuspendLayout();
+			((ISupportInitialize)_HistoryGrid1).BeginInit();
+			_HistoryPanel1.SuspendLayout();
+			_HistoryPanel2.SuspendLayout();
+			_HistoryPanel3.SuspendLayout();
+			_HistoryGroupBox2.SuspendLayout();
+			_HistoryGroupBox3.SuspendLayout();
+			_HistoryPanelEx1.SuspendLayout();
 			_PanelEx1Comment1.SuspendLayout();
-			((ISupportInitialize)lui).BeginInit();
-			luj.SuspendLayout();
-			lul.SuspendLayout();
-			lum.SuspendLayout();
-			lus.SuspendLayout();
-			luz.SuspendLayout();
-			lve.SuspendLayout();
+			((ISupportInitialize)_HistoryGrid2).BeginInit();
+			_HistoryPanel4.SuspendLayout();
+			_HistoryPanel5.SuspendLayout();
+			_HistoryGroupBox4.SuspendLayout();
+			_HistoryGroupBox5.SuspendLayout();
+			_HistoryPanel6.SuspendLayout();
+			_HistoryGroupBox6.SuspendLayout();
 			_PanelSeparater20.SuspendLayout();
 			_PanelSeparater21.SuspendLayout();
 			_PanelSeparater22.SuspendLayout();
@@ -1446,8 +1446,8 @@ namespace EvviZo
 			// 
 			kenTab.Controls.Add(kenTabPage7);
 			kenTab.Controls.Add(kenTabPage8);
-			kenTab.Controls.Add(lss);
-			kenTab.Controls.Add(lvd);
+			kenTab.Controls.Add(_HistoryTabPage1);
+			kenTab.Controls.Add(_HistoryTabPage2);
 			kenTab.Location = new Point(414, 280);
 			kenTab.Name = "kenTab";
 			kenTab.Size = new Size(640, 400);
@@ -1466,15 +1466,15 @@ namespace EvviZo
 			// 
 			// HistoryTabPage1
 			// 
-			lss.Location = new Point(1, 24);
-			lss.Name = "HistoryTabPage1";
-			lss.Size = new Size(60, 40);
+			_HistoryTabPage1.Location = new Point(1, 24);
+			_HistoryTabPage1.Name = "HistoryTabPage1";
+			_HistoryTabPage1.Size = new Size(60, 40);
 			// 
 			// HistoryTabPage2
 			// 
-			lvd.Location = new Point(1, 24);
-			lvd.Name = "HistoryTabPage2";
-			lvd.Size = new Size(60, 40);
+			_HistoryTabPage2.Location = new Point(1, 24);
+			_HistoryTabPage2.Name = "HistoryTabPage2";
+			_HistoryTabPage2.Size = new Size(60, 40);
 			// 
 			// graphPanel
 			// 
@@ -2666,336 +2666,336 @@ namespace EvviZo
 			// 
 			// HistoryLabel1
 			// 
-			lsc.Location = new Point(8, 2696);
-			lsc.Name = "HistoryLabel1";
-			lsc.Size = new Size(100, 20);
+			_HistoryLabel1.Location = new Point(8, 2696);
+			_HistoryLabel1.Name = "HistoryLabel1";
+			_HistoryLabel1.Size = new Size(100, 20);
 			// 
 			// HistoryLabel2
 			// 
-			lsd.Location = new Point(114, 2696);
-			lsd.Name = "HistoryLabel2";
-			lsd.Size = new Size(100, 20);
+			_HistoryLabel2.Location = new Point(114, 2696);
+			_HistoryLabel2.Name = "HistoryLabel2";
+			_HistoryLabel2.Size = new Size(100, 20);
 			// 
 			// HistoryLabel3
 			// 
-			lse.Location = new Point(220, 2696);
-			lse.Name = "HistoryLabel3";
-			lse.Size = new Size(100, 20);
+			_HistoryLabel3.Location = new Point(220, 2696);
+			_HistoryLabel3.Name = "HistoryLabel3";
+			_HistoryLabel3.Size = new Size(100, 20);
 			// 
 			// HistoryLabel4
 			// 
-			lsf.Location = new Point(326, 2696);
-			lsf.Name = "HistoryLabel4";
-			lsf.Size = new Size(100, 20);
+			_HistoryLabel4.Location = new Point(326, 2696);
+			_HistoryLabel4.Name = "HistoryLabel4";
+			_HistoryLabel4.Size = new Size(100, 20);
 			// 
 			// HistoryLabel5
 			// 
-			lsg.Location = new Point(432, 2696);
-			lsg.Name = "HistoryLabel5";
-			lsg.Size = new Size(100, 20);
+			_HistoryLabel5.Location = new Point(432, 2696);
+			_HistoryLabel5.Name = "HistoryLabel5";
+			_HistoryLabel5.Size = new Size(100, 20);
 			// 
 			// HistoryGroupBox1
 			// 
-			lsh.Location = new Point(538, 2696);
-			lsh.Name = "HistoryGroupBox1";
-			lsh.Size = new Size(60, 40);
-			lsh.TabStop = false;
+			_HistoryGroupBox1.Location = new Point(538, 2696);
+			_HistoryGroupBox1.Name = "HistoryGroupBox1";
+			_HistoryGroupBox1.Size = new Size(60, 40);
+			_HistoryGroupBox1.TabStop = false;
 			// 
 			// HistoryLabel6
 			// 
-			lsi.Location = new Point(604, 2696);
-			lsi.Name = "HistoryLabel6";
-			lsi.Size = new Size(100, 20);
+			_HistoryLabel6.Location = new Point(604, 2696);
+			_HistoryLabel6.Name = "HistoryLabel6";
+			_HistoryLabel6.Size = new Size(100, 20);
 			// 
 			// HistoryLabel7
 			// 
-			lsj.Location = new Point(710, 2696);
-			lsj.Name = "HistoryLabel7";
-			lsj.Size = new Size(100, 20);
+			_HistoryLabel7.Location = new Point(710, 2696);
+			_HistoryLabel7.Name = "HistoryLabel7";
+			_HistoryLabel7.Size = new Size(100, 20);
 			// 
 			// HistoryLabel8
 			// 
-			lsk.Location = new Point(816, 2696);
-			lsk.Name = "HistoryLabel8";
-			lsk.Size = new Size(100, 20);
+			_HistoryLabel8.Location = new Point(816, 2696);
+			_HistoryLabel8.Name = "HistoryLabel8";
+			_HistoryLabel8.Size = new Size(100, 20);
 			// 
 			// HistoryLabel9
 			// 
-			lsl.Location = new Point(922, 2696);
-			lsl.Name = "HistoryLabel9";
-			lsl.Size = new Size(100, 20);
+			_HistoryLabel9.Location = new Point(922, 2696);
+			_HistoryLabel9.Name = "HistoryLabel9";
+			_HistoryLabel9.Size = new Size(100, 20);
 			// 
 			// HistoryLabel10
 			// 
-			lsm.Location = new Point(1028, 2696);
-			lsm.Name = "HistoryLabel10";
-			lsm.Size = new Size(100, 20);
+			_HistoryLabel10.Location = new Point(1028, 2696);
+			_HistoryLabel10.Name = "HistoryLabel10";
+			_HistoryLabel10.Size = new Size(100, 20);
 			// 
 			// HistoryLabel11
 			// 
-			lsn.Location = new Point(1134, 2696);
-			lsn.Name = "HistoryLabel11";
-			lsn.Size = new Size(100, 20);
+			_HistoryLabel11.Location = new Point(1134, 2696);
+			_HistoryLabel11.Name = "HistoryLabel11";
+			_HistoryLabel11.Size = new Size(100, 20);
 			// 
 			// HistoryLabel12
 			// 
-			lso.Location = new Point(8, 2742);
-			lso.Name = "HistoryLabel12";
-			lso.Size = new Size(100, 20);
+			_HistoryLabel12.Location = new Point(8, 2742);
+			_HistoryLabel12.Name = "HistoryLabel12";
+			_HistoryLabel12.Size = new Size(100, 20);
 			// 
 			// HistoryLabel13
 			// 
-			lsp.Location = new Point(114, 2742);
-			lsp.Name = "HistoryLabel13";
-			lsp.Size = new Size(100, 20);
+			_HistoryLabel13.Location = new Point(114, 2742);
+			_HistoryLabel13.Name = "HistoryLabel13";
+			_HistoryLabel13.Size = new Size(100, 20);
 			// 
 			// HistoryLabel14
 			// 
-			lsq.Location = new Point(220, 2742);
-			lsq.Name = "HistoryLabel14";
-			lsq.Size = new Size(100, 20);
+			_HistoryLabel14.Location = new Point(220, 2742);
+			_HistoryLabel14.Name = "HistoryLabel14";
+			_HistoryLabel14.Size = new Size(100, 20);
 			// 
 			// HistoryLabel15
 			// 
-			lsr.Location = new Point(326, 2742);
-			lsr.Name = "HistoryLabel15";
-			lsr.Size = new Size(100, 20);
+			_HistoryLabel15.Location = new Point(326, 2742);
+			_HistoryLabel15.Name = "HistoryLabel15";
+			_HistoryLabel15.Size = new Size(100, 20);
 			// 
 			// HistoryTextBox1
 			// 
-			lst.Location = new Point(432, 2742);
-			lst.Name = "HistoryTextBox1";
-			lst.Size = new Size(100, 22);
+			_HistoryTextBox1.Location = new Point(432, 2742);
+			_HistoryTextBox1.Name = "HistoryTextBox1";
+			_HistoryTextBox1.Size = new Size(100, 22);
 			// 
 			// HistoryTextBox2
 			// 
-			lsu.Location = new Point(538, 2742);
-			lsu.Name = "HistoryTextBox2";
-			lsu.Size = new Size(100, 22);
+			_HistoryTextBox2.Location = new Point(538, 2742);
+			_HistoryTextBox2.Name = "HistoryTextBox2";
+			_HistoryTextBox2.Size = new Size(100, 22);
 			// 
 			// HistoryGrid1
 			// 
-			lsv.Location = new Point(644, 2742);
-			lsv.Name = "HistoryGrid1";
-			lsv.Size = new Size(400, 160);
+			_HistoryGrid1.Location = new Point(644, 2742);
+			_HistoryGrid1.Name = "HistoryGrid1";
+			_HistoryGrid1.Size = new Size(400, 160);
 			// 
 			// HistoryLabel16
 			// 
-			lsw.Location = new Point(1050, 2742);
-			lsw.Name = "HistoryLabel16";
-			lsw.Size = new Size(100, 20);
+			_HistoryLabel16.Location = new Point(1050, 2742);
+			_HistoryLabel16.Name = "HistoryLabel16";
+			_HistoryLabel16.Size = new Size(100, 20);
 			// 
 			// HistoryLabel17
 			// 
-			lsx.Location = new Point(1156, 2742);
-			lsx.Name = "HistoryLabel17";
-			lsx.Size = new Size(100, 20);
+			_HistoryLabel17.Location = new Point(1156, 2742);
+			_HistoryLabel17.Name = "HistoryLabel17";
+			_HistoryLabel17.Size = new Size(100, 20);
 			// 
 			// HistoryLabel18
 			// 
-			lsy.Location = new Point(8, 2908);
-			lsy.Name = "HistoryLabel18";
-			lsy.Size = new Size(100, 20);
+			_HistoryLabel18.Location = new Point(8, 2908);
+			_HistoryLabel18.Name = "HistoryLabel18";
+			_HistoryLabel18.Size = new Size(100, 20);
 			// 
 			// HistoryButton1
 			// 
-			lsz.Location = new Point(114, 2908);
-			lsz.Name = "HistoryButton1";
-			lsz.Size = new Size(90, 26);
-			lsz.UseVisualStyleBackColor = true;
+			_HistoryButton1.Location = new Point(114, 2908);
+			_HistoryButton1.Name = "HistoryButton1";
+			_HistoryButton1.Size = new Size(90, 26);
+			_HistoryButton1.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel19
 			// 
-			ltf.Location = new Point(210, 2908);
-			ltf.Name = "HistoryLabel19";
-			ltf.Size = new Size(100, 20);
+			_HistoryLabel19.Location = new Point(210, 2908);
+			_HistoryLabel19.Name = "HistoryLabel19";
+			_HistoryLabel19.Size = new Size(100, 20);
 			// 
 			// HistoryLabel20
 			// 
-			ltg.Location = new Point(316, 2908);
-			ltg.Name = "HistoryLabel20";
-			ltg.Size = new Size(100, 20);
+			_HistoryLabel20.Location = new Point(316, 2908);
+			_HistoryLabel20.Name = "HistoryLabel20";
+			_HistoryLabel20.Size = new Size(100, 20);
 			// 
 			// HistoryLabel21
 			// 
-			lth.Location = new Point(422, 2908);
-			lth.Name = "HistoryLabel21";
-			lth.Size = new Size(100, 20);
+			_HistoryLabel21.Location = new Point(422, 2908);
+			_HistoryLabel21.Name = "HistoryLabel21";
+			_HistoryLabel21.Size = new Size(100, 20);
 			// 
 			// HistoryLabel22
 			// 
-			lti.Location = new Point(528, 2908);
-			lti.Name = "HistoryLabel22";
-			lti.Size = new Size(100, 20);
+			_HistoryLabel22.Location = new Point(528, 2908);
+			_HistoryLabel22.Name = "HistoryLabel22";
+			_HistoryLabel22.Size = new Size(100, 20);
 			// 
 			// HistoryLabel23
 			// 
-			ltj.Location = new Point(634, 2908);
-			ltj.Name = "HistoryLabel23";
-			ltj.Size = new Size(100, 20);
+			_HistoryLabel23.Location = new Point(634, 2908);
+			_HistoryLabel23.Name = "HistoryLabel23";
+			_HistoryLabel23.Size = new Size(100, 20);
 			// 
 			// HistoryTextBox3
 			// 
-			ltk.Location = new Point(740, 2908);
-			ltk.Name = "HistoryTextBox3";
-			ltk.Size = new Size(100, 22);
+			_HistoryTextBox3.Location = new Point(740, 2908);
+			_HistoryTextBox3.Name = "HistoryTextBox3";
+			_HistoryTextBox3.Size = new Size(100, 22);
 			// 
 			// HistoryLabel24
 			// 
-			ltl.Location = new Point(846, 2908);
-			ltl.Name = "HistoryLabel24";
-			ltl.Size = new Size(100, 20);
+			_HistoryLabel24.Location = new Point(846, 2908);
+			_HistoryLabel24.Name = "HistoryLabel24";
+			_HistoryLabel24.Size = new Size(100, 20);
 			// 
 			// HistoryPanel1
 			// 
-			ltm.Location = new Point(952, 2908);
-			ltm.Name = "HistoryPanel1";
-			ltm.Size = new Size(60, 40);
+			_HistoryPanel1.Location = new Point(952, 2908);
+			_HistoryPanel1.Name = "HistoryPanel1";
+			_HistoryPanel1.Size = new Size(60, 40);
 			// 
 			// HistoryComboBox1
 			// 
-			ltn.Location = new Point(1018, 2908);
-			ltn.Name = "HistoryComboBox1";
-			ltn.Size = new Size(120, 22);
+			_HistoryComboBox1.Location = new Point(1018, 2908);
+			_HistoryComboBox1.Name = "HistoryComboBox1";
+			_HistoryComboBox1.Size = new Size(120, 22);
 			// 
 			// HistoryPanel2
 			// 
-			lto.Location = new Point(1144, 2908);
-			lto.Name = "HistoryPanel2";
-			lto.Size = new Size(60, 40);
+			_HistoryPanel2.Location = new Point(1144, 2908);
+			_HistoryPanel2.Name = "HistoryPanel2";
+			_HistoryPanel2.Size = new Size(60, 40);
 			// 
 			// HistoryButton2
 			// 
-			ltq.Location = new Point(8, 2954);
-			ltq.Name = "HistoryButton2";
-			ltq.Size = new Size(90, 26);
-			ltq.UseVisualStyleBackColor = true;
+			_HistoryButton2.Location = new Point(8, 2954);
+			_HistoryButton2.Name = "HistoryButton2";
+			_HistoryButton2.Size = new Size(90, 26);
+			_HistoryButton2.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton3
 			// 
-			ltr.Location = new Point(104, 2954);
-			ltr.Name = "HistoryButton3";
-			ltr.Size = new Size(90, 26);
-			ltr.UseVisualStyleBackColor = true;
+			_HistoryButton3.Location = new Point(104, 2954);
+			_HistoryButton3.Name = "HistoryButton3";
+			_HistoryButton3.Size = new Size(90, 26);
+			_HistoryButton3.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton4
 			// 
-			lts.Location = new Point(200, 2954);
-			lts.Name = "HistoryButton4";
-			lts.Size = new Size(90, 26);
-			lts.UseVisualStyleBackColor = true;
+			_HistoryButton4.Location = new Point(200, 2954);
+			_HistoryButton4.Name = "HistoryButton4";
+			_HistoryButton4.Size = new Size(90, 26);
+			_HistoryButton4.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton5
 			// 
-			ltt.Location = new Point(296, 2954);
-			ltt.Name = "HistoryButton5";
-			ltt.Size = new Size(90, 26);
-			ltt.UseVisualStyleBackColor = true;
+			_HistoryButton5.Location = new Point(296, 2954);
+			_HistoryButton5.Name = "HistoryButton5";
+			_HistoryButton5.Size = new Size(90, 26);
+			_HistoryButton5.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel25
 			// 
-			ltu.Location = new Point(392, 2954);
-			ltu.Name = "HistoryLabel25";
-			ltu.Size = new Size(100, 20);
+			_HistoryLabel25.Location = new Point(392, 2954);
+			_HistoryLabel25.Name = "HistoryLabel25";
+			_HistoryLabel25.Size = new Size(100, 20);
 			// 
 			// HistoryPanel3
 			// 
-			ltv.Location = new Point(498, 2954);
-			ltv.Name = "HistoryPanel3";
-			ltv.Size = new Size(60, 40);
+			_HistoryPanel3.Location = new Point(498, 2954);
+			_HistoryPanel3.Name = "HistoryPanel3";
+			_HistoryPanel3.Size = new Size(60, 40);
 			// 
 			// HistoryGroupBox2
 			// 
-			ltw.Location = new Point(564, 2954);
-			ltw.Name = "HistoryGroupBox2";
-			ltw.Size = new Size(60, 40);
-			ltw.TabStop = false;
+			_HistoryGroupBox2.Location = new Point(564, 2954);
+			_HistoryGroupBox2.Name = "HistoryGroupBox2";
+			_HistoryGroupBox2.Size = new Size(60, 40);
+			_HistoryGroupBox2.TabStop = false;
 			// 
 			// HistoryDropDownButton1
 			// 
-			ltx.Location = new Point(630, 2954);
-			ltx.Name = "HistoryDropDownButton1";
-			ltx.Size = new Size(90, 26);
-			ltx.Text = "";
-			ltx.UseVisualStyleBackColor = true;
+			_HistoryDropDownButton1.Location = new Point(630, 2954);
+			_HistoryDropDownButton1.Name = "HistoryDropDownButton1";
+			_HistoryDropDownButton1.Size = new Size(90, 26);
+			_HistoryDropDownButton1.Text = "";
+			_HistoryDropDownButton1.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton6
 			// 
-			lty.Location = new Point(726, 2954);
-			lty.Name = "HistoryButton6";
-			lty.Size = new Size(90, 26);
-			lty.UseVisualStyleBackColor = true;
+			_HistoryButton6.Location = new Point(726, 2954);
+			_HistoryButton6.Name = "HistoryButton6";
+			_HistoryButton6.Size = new Size(90, 26);
+			_HistoryButton6.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton7
 			// 
-			ltz.Location = new Point(822, 2954);
-			ltz.Name = "HistoryButton7";
-			ltz.Size = new Size(90, 26);
-			ltz.UseVisualStyleBackColor = true;
+			_HistoryButton7.Location = new Point(822, 2954);
+			_HistoryButton7.Name = "HistoryButton7";
+			_HistoryButton7.Size = new Size(90, 26);
+			_HistoryButton7.UseVisualStyleBackColor = true;
 			// 
 			// HistoryButton8
 			// 
-			lua.Location = new Point(918, 2954);
-			lua.Name = "HistoryButton8";
-			lua.Size = new Size(90, 26);
-			lua.UseVisualStyleBackColor = true;
+			_HistoryButton8.Location = new Point(918, 2954);
+			_HistoryButton8.Name = "HistoryButton8";
+			_HistoryButton8.Size = new Size(90, 26);
+			_HistoryButton8.UseVisualStyleBackColor = true;
 			// 
 			// HistoryGroupBox3
 			// 
-			lub.Location = new Point(1014, 2954);
-			lub.Name = "HistoryGroupBox3";
-			lub.Size = new Size(60, 40);
-			lub.TabStop = false;
+			_HistoryGroupBox3.Location = new Point(1014, 2954);
+			_HistoryGroupBox3.Name = "HistoryGroupBox3";
+			_HistoryGroupBox3.Size = new Size(60, 40);
+			_HistoryGroupBox3.TabStop = false;
 			// 
 			// HistoryPanelEx1
 			// 
-			luc.Controls.Add(lta);
-			luc.Controls.Add(ltb);
-			luc.Controls.Add(ltc);
-			luc.Controls.Add(ltd);
-			luc.Controls.Add(lte);
-			luc.Controls.Add(ltp);
-			luc.Controls.Add(_PanelEx1Comment1);
-			luc.Controls.Add(mrx);
-			luc.Location = new Point(8, 3000);
-			luc.Name = "HistoryPanelEx1";
-			luc.Size = new Size(546, 82);
+			_HistoryPanelEx1.Controls.Add(_HistoryLabelEx1);
+			_HistoryPanelEx1.Controls.Add(_HistoryLabelEx2);
+			_HistoryPanelEx1.Controls.Add(_HistoryLabelEx3);
+			_HistoryPanelEx1.Controls.Add(_HistoryLabelEx4);
+			_HistoryPanelEx1.Controls.Add(_HistoryLabelEx5);
+			_HistoryPanelEx1.Controls.Add(_HistoryLabelEx6);
+			_HistoryPanelEx1.Controls.Add(_PanelEx1Comment1);
+			_HistoryPanelEx1.Controls.Add(mrx);
+			_HistoryPanelEx1.Location = new Point(8, 3000);
+			_HistoryPanelEx1.Name = "HistoryPanelEx1";
+			_HistoryPanelEx1.Size = new Size(546, 82);
 			// 
 			// HistoryLabelEx1
 			// 
-			lta.Location = new Point(8, 8);
-			lta.Name = "HistoryLabelEx1";
-			lta.Size = new Size(100, 20);
+			_HistoryLabelEx1.Location = new Point(8, 8);
+			_HistoryLabelEx1.Name = "HistoryLabelEx1";
+			_HistoryLabelEx1.Size = new Size(100, 20);
 			// 
 			// HistoryLabelEx2
 			// 
-			ltb.Location = new Point(114, 8);
-			ltb.Name = "HistoryLabelEx2";
-			ltb.Size = new Size(100, 20);
+			_HistoryLabelEx2.Location = new Point(114, 8);
+			_HistoryLabelEx2.Name = "HistoryLabelEx2";
+			_HistoryLabelEx2.Size = new Size(100, 20);
 			// 
 			// HistoryLabelEx3
 			// 
-			ltc.Location = new Point(220, 8);
-			ltc.Name = "HistoryLabelEx3";
-			ltc.Size = new Size(100, 20);
+			_HistoryLabelEx3.Location = new Point(220, 8);
+			_HistoryLabelEx3.Name = "HistoryLabelEx3";
+			_HistoryLabelEx3.Size = new Size(100, 20);
 			// 
 			// HistoryLabelEx4
 			// 
-			ltd.Location = new Point(326, 8);
-			ltd.Name = "HistoryLabelEx4";
-			ltd.Size = new Size(100, 20);
+			_HistoryLabelEx4.Location = new Point(326, 8);
+			_HistoryLabelEx4.Name = "HistoryLabelEx4";
+			_HistoryLabelEx4.Size = new Size(100, 20);
 			// 
 			// HistoryLabelEx5
 			// 
-			lte.Location = new Point(432, 8);
-			lte.Name = "HistoryLabelEx5";
-			lte.Size = new Size(100, 20);
+			_HistoryLabelEx5.Location = new Point(432, 8);
+			_HistoryLabelEx5.Name = "HistoryLabelEx5";
+			_HistoryLabelEx5.Size = new Size(100, 20);
 			// 
 			// HistoryLabelEx6
 			// 
-			ltp.Location = new Point(8, 34);
-			ltp.Name = "HistoryLabelEx6";
-			ltp.Size = new Size(100, 20);
+			_HistoryLabelEx6.Location = new Point(8, 34);
+			_HistoryLabelEx6.Name = "HistoryLabelEx6";
+			_HistoryLabelEx6.Size = new Size(100, 20);
 			// 
 			// PanelEx1Comment1
 			// 
@@ -3011,202 +3011,202 @@ namespace EvviZo
 			// 
 			// HistoryLabel26
 			// 
-			lud.Location = new Point(560, 3000);
-			lud.Name = "HistoryLabel26";
-			lud.Size = new Size(100, 20);
+			_HistoryLabel26.Location = new Point(560, 3000);
+			_HistoryLabel26.Name = "HistoryLabel26";
+			_HistoryLabel26.Size = new Size(100, 20);
 			// 
 			// HistoryButton9
 			// 
-			lue.Location = new Point(666, 3000);
-			lue.Name = "HistoryButton9";
-			lue.Size = new Size(90, 26);
-			lue.Text = "コメント";
-			lue.UseVisualStyleBackColor = true;
+			_HistoryButton9.Location = new Point(666, 3000);
+			_HistoryButton9.Name = "HistoryButton9";
+			_HistoryButton9.Size = new Size(90, 26);
+			_HistoryButton9.Text = "コメント";
+			_HistoryButton9.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel27
 			// 
-			luf.Location = new Point(762, 3000);
-			luf.Name = "HistoryLabel27";
-			luf.Size = new Size(100, 20);
+			_HistoryLabel27.Location = new Point(762, 3000);
+			_HistoryLabel27.Name = "HistoryLabel27";
+			_HistoryLabel27.Size = new Size(100, 20);
 			// 
 			// HistoryButton10
 			// 
-			lug.Location = new Point(868, 3000);
-			lug.Name = "HistoryButton10";
-			lug.Size = new Size(90, 26);
-			lug.UseVisualStyleBackColor = true;
+			_HistoryButton10.Location = new Point(868, 3000);
+			_HistoryButton10.Name = "HistoryButton10";
+			_HistoryButton10.Size = new Size(90, 26);
+			_HistoryButton10.UseVisualStyleBackColor = true;
 			// 
 			// HistoryDropDownButton2
 			// 
-			luh.Location = new Point(964, 3000);
-			luh.Name = "HistoryDropDownButton2";
-			luh.Size = new Size(90, 26);
-			luh.Text = "";
-			luh.UseVisualStyleBackColor = true;
+			_HistoryDropDownButton2.Location = new Point(964, 3000);
+			_HistoryDropDownButton2.Name = "HistoryDropDownButton2";
+			_HistoryDropDownButton2.Size = new Size(90, 26);
+			_HistoryDropDownButton2.Text = "";
+			_HistoryDropDownButton2.UseVisualStyleBackColor = true;
 			// 
 			// HistoryGrid2
 			// 
-			lui.Location = new Point(8, 3088);
-			lui.Name = "HistoryGrid2";
-			lui.Size = new Size(400, 160);
+			_HistoryGrid2.Location = new Point(8, 3088);
+			_HistoryGrid2.Name = "HistoryGrid2";
+			_HistoryGrid2.Size = new Size(400, 160);
 			// 
 			// HistoryPanel4
 			// 
-			luj.Location = new Point(414, 3088);
-			luj.Name = "HistoryPanel4";
-			luj.Size = new Size(60, 40);
+			_HistoryPanel4.Location = new Point(414, 3088);
+			_HistoryPanel4.Name = "HistoryPanel4";
+			_HistoryPanel4.Size = new Size(60, 40);
 			// 
 			// HistoryButton11
 			// 
-			luk.Location = new Point(480, 3088);
-			luk.Name = "HistoryButton11";
-			luk.Size = new Size(90, 26);
-			luk.UseVisualStyleBackColor = true;
+			_HistoryButton11.Location = new Point(480, 3088);
+			_HistoryButton11.Name = "HistoryButton11";
+			_HistoryButton11.Size = new Size(90, 26);
+			_HistoryButton11.UseVisualStyleBackColor = true;
 			// 
 			// HistoryPanel5
 			// 
-			lul.Location = new Point(576, 3088);
-			lul.Name = "HistoryPanel5";
-			lul.Size = new Size(60, 40);
+			_HistoryPanel5.Location = new Point(576, 3088);
+			_HistoryPanel5.Name = "HistoryPanel5";
+			_HistoryPanel5.Size = new Size(60, 40);
 			// 
 			// HistoryGroupBox4
 			// 
-			lum.Location = new Point(642, 3088);
-			lum.Name = "HistoryGroupBox4";
-			lum.Size = new Size(60, 40);
-			lum.TabStop = false;
+			_HistoryGroupBox4.Location = new Point(642, 3088);
+			_HistoryGroupBox4.Name = "HistoryGroupBox4";
+			_HistoryGroupBox4.Size = new Size(60, 40);
+			_HistoryGroupBox4.TabStop = false;
 			// 
 			// HistoryCheckBox1
 			// 
-			lun.Location = new Point(708, 3088);
-			lun.Name = "HistoryCheckBox1";
-			lun.Size = new Size(110, 20);
-			lun.AutoSize = true;
+			_HistoryCheckBox1.Location = new Point(708, 3088);
+			_HistoryCheckBox1.Name = "HistoryCheckBox1";
+			_HistoryCheckBox1.Size = new Size(110, 20);
+			_HistoryCheckBox1.AutoSize = true;
 			// 
 			// HistoryCheckBox2
 			// 
-			luo.Location = new Point(824, 3088);
-			luo.Name = "HistoryCheckBox2";
-			luo.Size = new Size(110, 20);
-			luo.AutoSize = true;
+			_HistoryCheckBox2.Location = new Point(824, 3088);
+			_HistoryCheckBox2.Name = "HistoryCheckBox2";
+			_HistoryCheckBox2.Size = new Size(110, 20);
+			_HistoryCheckBox2.AutoSize = true;
 			// 
 			// HistoryCheckBox3
 			// 
-			lup.Location = new Point(940, 3088);
-			lup.Name = "HistoryCheckBox3";
-			lup.Size = new Size(110, 20);
-			lup.AutoSize = true;
+			_HistoryCheckBox3.Location = new Point(940, 3088);
+			_HistoryCheckBox3.Name = "HistoryCheckBox3";
+			_HistoryCheckBox3.Size = new Size(110, 20);
+			_HistoryCheckBox3.AutoSize = true;
 			// 
 			// HistoryLabel28
 			// 
-			luq.Location = new Point(1056, 3088);
-			luq.Name = "HistoryLabel28";
-			luq.Size = new Size(100, 20);
+			_HistoryLabel28.Location = new Point(1056, 3088);
+			_HistoryLabel28.Name = "HistoryLabel28";
+			_HistoryLabel28.Size = new Size(100, 20);
 			// 
 			// HistoryLabel29
 			// 
-			lur.Location = new Point(8, 3254);
-			lur.Name = "HistoryLabel29";
-			lur.Size = new Size(100, 20);
+			_HistoryLabel29.Location = new Point(8, 3254);
+			_HistoryLabel29.Name = "HistoryLabel29";
+			_HistoryLabel29.Size = new Size(100, 20);
 			// 
 			// HistoryGroupBox5
 			// 
-			lus.Location = new Point(114, 3254);
-			lus.Name = "HistoryGroupBox5";
-			lus.Size = new Size(60, 40);
-			lus.TabStop = false;
+			_HistoryGroupBox5.Location = new Point(114, 3254);
+			_HistoryGroupBox5.Name = "HistoryGroupBox5";
+			_HistoryGroupBox5.Size = new Size(60, 40);
+			_HistoryGroupBox5.TabStop = false;
 			// 
 			// HistoryRadioButton1
 			// 
-			lut.Location = new Point(180, 3254);
-			lut.Name = "HistoryRadioButton1";
-			lut.Size = new Size(110, 20);
-			lut.AutoSize = true;
+			_HistoryRadioButton1.Location = new Point(180, 3254);
+			_HistoryRadioButton1.Name = "HistoryRadioButton1";
+			_HistoryRadioButton1.Size = new Size(110, 20);
+			_HistoryRadioButton1.AutoSize = true;
 			// 
 			// HistoryRadioButton2
 			// 
-			luu.Location = new Point(296, 3254);
-			luu.Name = "HistoryRadioButton2";
-			luu.Size = new Size(110, 20);
-			luu.AutoSize = true;
+			_HistoryRadioButton2.Location = new Point(296, 3254);
+			_HistoryRadioButton2.Name = "HistoryRadioButton2";
+			_HistoryRadioButton2.Size = new Size(110, 20);
+			_HistoryRadioButton2.AutoSize = true;
 			// 
 			// HistoryRadioButton3
 			// 
-			luv.Location = new Point(412, 3254);
-			luv.Name = "HistoryRadioButton3";
-			luv.Size = new Size(110, 20);
-			luv.AutoSize = true;
+			_HistoryRadioButton3.Location = new Point(412, 3254);
+			_HistoryRadioButton3.Name = "HistoryRadioButton3";
+			_HistoryRadioButton3.Size = new Size(110, 20);
+			_HistoryRadioButton3.AutoSize = true;
 			// 
 			// HistoryRadioButton4
 			// 
-			luw.Location = new Point(528, 3254);
-			luw.Name = "HistoryRadioButton4";
-			luw.Size = new Size(110, 20);
-			luw.AutoSize = true;
+			_HistoryRadioButton4.Location = new Point(528, 3254);
+			_HistoryRadioButton4.Name = "HistoryRadioButton4";
+			_HistoryRadioButton4.Size = new Size(110, 20);
+			_HistoryRadioButton4.AutoSize = true;
 			// 
 			// HistoryRadioButton5
 			// 
-			lux.Location = new Point(644, 3254);
-			lux.Name = "HistoryRadioButton5";
-			lux.Size = new Size(110, 20);
-			lux.AutoSize = true;
+			_HistoryRadioButton5.Location = new Point(644, 3254);
+			_HistoryRadioButton5.Name = "HistoryRadioButton5";
+			_HistoryRadioButton5.Size = new Size(110, 20);
+			_HistoryRadioButton5.AutoSize = true;
 			// 
 			// HistoryRadioButton6
 			// 
-			luy.Location = new Point(760, 3254);
-			luy.Name = "HistoryRadioButton6";
-			luy.Size = new Size(110, 20);
-			luy.AutoSize = true;
+			_HistoryRadioButton6.Location = new Point(760, 3254);
+			_HistoryRadioButton6.Name = "HistoryRadioButton6";
+			_HistoryRadioButton6.Size = new Size(110, 20);
+			_HistoryRadioButton6.AutoSize = true;
 			// 
 			// HistoryPanel6
 			// 
-			luz.Location = new Point(876, 3254);
-			luz.Name = "HistoryPanel6";
-			luz.Size = new Size(60, 40);
+			_HistoryPanel6.Location = new Point(876, 3254);
+			_HistoryPanel6.Name = "HistoryPanel6";
+			_HistoryPanel6.Size = new Size(60, 40);
 			// 
 			// HistoryLabel30
 			// 
-			lva.Location = new Point(942, 3254);
-			lva.Name = "HistoryLabel30";
-			lva.Size = new Size(100, 20);
+			_HistoryLabel30.Location = new Point(942, 3254);
+			_HistoryLabel30.Name = "HistoryLabel30";
+			_HistoryLabel30.Size = new Size(100, 20);
 			// 
 			// HistoryButton12
 			// 
-			lvb.Location = new Point(1048, 3254);
-			lvb.Name = "HistoryButton12";
-			lvb.Size = new Size(90, 26);
-			lvb.UseVisualStyleBackColor = true;
+			_HistoryButton12.Location = new Point(1048, 3254);
+			_HistoryButton12.Name = "HistoryButton12";
+			_HistoryButton12.Size = new Size(90, 26);
+			_HistoryButton12.UseVisualStyleBackColor = true;
 			// 
 			// HistoryLabel31
 			// 
-			lvc.Location = new Point(1144, 3254);
-			lvc.Name = "HistoryLabel31";
-			lvc.Size = new Size(100, 20);
+			_HistoryLabel31.Location = new Point(1144, 3254);
+			_HistoryLabel31.Name = "HistoryLabel31";
+			_HistoryLabel31.Size = new Size(100, 20);
 			// 
 			// HistoryGroupBox6
 			// 
-			lve.Location = new Point(8, 3300);
-			lve.Name = "HistoryGroupBox6";
-			lve.Size = new Size(60, 40);
-			lve.TabStop = false;
+			_HistoryGroupBox6.Location = new Point(8, 3300);
+			_HistoryGroupBox6.Name = "HistoryGroupBox6";
+			_HistoryGroupBox6.Size = new Size(60, 40);
+			_HistoryGroupBox6.TabStop = false;
 			// 
 			// HistoryTextBox4
 			// 
-			lvf.Location = new Point(74, 3300);
-			lvf.Name = "HistoryTextBox4";
-			lvf.Size = new Size(100, 22);
+			_HistoryTextBox4.Location = new Point(74, 3300);
+			_HistoryTextBox4.Name = "HistoryTextBox4";
+			_HistoryTextBox4.Size = new Size(100, 22);
 			// 
 			// HistoryTextBox5
 			// 
-			lvg.Location = new Point(180, 3300);
-			lvg.Name = "HistoryTextBox5";
-			lvg.Size = new Size(100, 22);
+			_HistoryTextBox5.Location = new Point(180, 3300);
+			_HistoryTextBox5.Name = "HistoryTextBox5";
+			_HistoryTextBox5.Size = new Size(100, 22);
 			// 
 			// HistoryLabel32
 			// 
-			lvh.Location = new Point(286, 3300);
-			lvh.Name = "HistoryLabel32";
-			lvh.Size = new Size(100, 20);
+			_HistoryLabel32.Location = new Point(286, 3300);
+			_HistoryLabel32.Name = "HistoryLabel32";
+			_HistoryLabel32.Size = new Size(100, 20);
 			// 
 			// PanelSeparater20
 			// 
@@ -5381,82 +5381,82 @@ namespace EvviZo
 			Controls.Add(label14);
 			Controls.Add(label13);
 			Controls.Add(label9);
-			Controls.Add(lsc);
-			Controls.Add(lsd);
-			Controls.Add(lse);
-			Controls.Add(lsf);
-			Controls.Add(lsg);
-			Controls.Add(lsh);
-			Controls.Add(lsi);
-			Controls.Add(lsj);
-			Controls.Add(lsk);
-			Controls.Add(lsl);
-			Controls.Add(lsm);
-			Controls.Add(lsn);
-			Controls.Add(lso);
-			Controls.Add(lsp);
-			Controls.Add(lsq);
-			Controls.Add(lsr);
-			Controls.Add(lst);
-			Controls.Add(lsu);
-			Controls.Add(lsv);
-			Controls.Add(lsw);
-			Controls.Add(lsx);
-			Controls.Add(lsy);
-			Controls.Add(lsz);
-			Controls.Add(ltf);
-			Controls.Add(ltg);
-			Controls.Add(lth);
-			Controls.Add(lti);
-			Controls.Add(ltj);
-			Controls.Add(ltk);
-			Controls.Add(ltl);
-			Controls.Add(ltm);
-			Controls.Add(ltn);
-			Controls.Add(lto);
-			Controls.Add(ltq);
-			Controls.Add(ltr);
-			Controls.Add(lts);
-			Controls.Add(ltt);
-			Controls.Add(ltu);
-			Controls.Add(ltv);
-			Controls.Add(ltw);
-			Controls.Add(ltx);
-			Controls.Add(lty);
-			Controls.Add(ltz);
-			Controls.Add(lua);
-			Controls.Add(lub);
-			Controls.Add(luc);
-			Controls.Add(lud);
-			Controls.Add(lue);
-			Controls.Add(luf);
-			Controls.Add(lug);
-			Controls.Add(luh);
-			Controls.Add(lui);
-			Controls.Add(luj);
-			Controls.Add(luk);
-			Controls.Add(lul);
-			Controls.Add(lum);
-			Controls.Add(lun);
-			Controls.Add(luo);
-			Controls.Add(lup);
-			Controls.Add(luq);
-			Controls.Add(lur);
-			Controls.Add(lus);
-			Controls.Add(lut);
-			Controls.Add(luu);
-			Controls.Add(luv);
-			Controls.Add(luw);
-			Controls.Add(lux);
-			Controls.Add(luy);
-			Controls.Add(luz);
-			Controls.Add(lva);
-			Controls.Add(lvb);
-			Controls.Add(lvc);
-			Controls.Add(lve);
-			Controls.Add(lvf);
-			Controls.Add(lvg);
-			Controls.Add(lvh);
+			Controls.Add(_HistoryLabel1);
+			Controls.Add(_HistoryLabel2);
+			Controls.Add(_HistoryLabel3);
+			Controls.Add(_HistoryLabel4);
+			Controls.Add(_HistoryLabel5);
+			Controls.Add(_HistoryGroupBox1);
+			Controls.Add(_HistoryLabel6);
+			Controls.Add(_HistoryLabel7);
+			Controls.Add(_HistoryLabel8);
+			Controls.Add(_HistoryLabel9);
+			Controls.Add(_HistoryLabel10);
+			Controls.Add(_HistoryLabel11);
+			Controls.Add(_HistoryLabel12);
+			Controls.Add(_HistoryLabel13);
+			Controls.Add(_HistoryLabel14);
+			Controls.Add(_HistoryLabel15);
+			Controls.Add(_HistoryTextBox1);
+			Controls.Add(_HistoryTextBox2);
+			Controls.Add(_HistoryGrid1);
+			Controls.Add(_HistoryLabel16);
+			Controls.Add(_HistoryLabel17);
+			Controls.Add(_HistoryLabel18);
+			Controls.Add(_HistoryButton1);
+			Controls.Add(_HistoryLabel19);
+			Controls.Add(_HistoryLabel20);
+			Controls.Add(_HistoryLabel21);
+			Controls.Add(_HistoryLabel22);
+			Controls.Add(_HistoryLabel23);
+			Controls.Add(_HistoryTextBox3);
+			Controls.Add(_HistoryLabel24);
+			Controls.Add(_HistoryPanel1);
+			Controls.Add(_HistoryComboBox1);
+			Controls.Add(_HistoryPanel2);
+			Controls.Add(_HistoryButton2);
+			Controls.Add(_HistoryButton3);
+			Controls.Add(_HistoryButton4);
+			Controls.Add(_HistoryButton5);
+			Controls.Add(_HistoryLabel25);
+			Controls.Add(_HistoryPanel3);
+			Controls.Add(_HistoryGroupBox2);
+			Controls.Add(_HistoryDropDownButton1);
+			Controls.Add(_HistoryButton6);
+			Controls.Add(_HistoryButton7);
+			Controls.Add(_HistoryButton8);
+			Controls.Add(_HistoryGroupBox3);
+			Controls.Add(_HistoryPanelEx1);
+			Controls.Add(_HistoryLabel26);
+			Controls.Add(_HistoryButton9);
+			Controls.Add(_HistoryLabel27);
+			Controls.Add(_HistoryButton10);
+			Controls.Add(_HistoryDropDownButton2);
+			Controls.Add(_HistoryGrid2);
+			Controls.Add(_HistoryPanel4);
+			Controls.Add(_HistoryButton11);
+			Controls.Add(_HistoryPanel5);
+			Controls.Add(_HistoryGroupBox4);
+			Controls.Add(_HistoryCheckBox1);
+			Controls.Add(_HistoryCheckBox2);
+			Controls.Add(_HistoryCheckBox3);
+			Controls.Add(_HistoryLabel28);
+			Controls.Add(_HistoryLabel29);
+			Controls.Add(_HistoryGroupBox5);
+			Controls.Add(_HistoryRadioButton1);
+			Controls.Add(_HistoryRadioButton2);
+			Controls.Add(_HistoryRadioButton3);
+			Controls.Add(_HistoryRadioButton4);
+			Controls.Add(_HistoryRadioButton5);
+			Controls.Add(_HistoryRadioButton6);
+			Controls.Add(_HistoryPanel6);
+			Controls.Add(_HistoryLabel30);
+			Controls.Add(_HistoryButton12);
+			Controls.Add(_HistoryLabel31);
+			Controls.Add(_HistoryGroupBox6);
+			Controls.Add(_HistoryTextBox4);
+			Controls.Add(_HistoryTextBox5);
+			Controls.Add(_HistoryLabel32);
 			Controls.Add(_PanelSeparater20);
 			Controls.Add(_PanelDtaBase);
 			Controls.Add(_PanelSeparateConsultHistoryTitle);
@@ -5790,22 +5790,22 @@ namespace EvviZo
 			_PanelSeparater22.ResumeLayout(false);
 			_PanelSeparater21.ResumeLayout(false);
 			_PanelSeparater20.ResumeLayout(false);
-			lve.ResumeLayout(false);
-			luz.ResumeLayout(false);
-			lus.ResumeLayout(false);
-			lum.ResumeLayout(false);
-			lul.ResumeLayout(false);
-			luj.ResumeLayout(false);
-			((ISupportInitialize)lui).EndInit();
+			_HistoryGroupBox6.ResumeLayout(false);
+			_HistoryPanel6.ResumeLayout(false);
+			_HistoryGroupBox5.ResumeLayout(false);
+			_HistoryGroupBox4.ResumeLayout(false);
+			_HistoryPanel5.ResumeLayout(false);
+			_HistoryPanel4.ResumeLayout(false);
+			((ISupportInitialize)_HistoryGrid2).EndInit();
 			_PanelEx1Comment1.ResumeLayout(false);
-			luc.ResumeLayout(false);
-			lub.ResumeLayout(false);
-			ltw.ResumeLayout(false);
-			ltv.ResumeLayout(false);
-			lto.ResumeLayout(false);
-			ltm.ResumeLayout(false);
-			((ISupportInitialize)lsv).EndInit();
-			lsh.ResumeLayout(false);
+			_HistoryPanelEx1.ResumeLayout(false);
+			_HistoryGroupBox3.ResumeLayout(false);
+			_HistoryGroupBox2.ResumeLayout(false);
+			_HistoryPanel3.ResumeLayout(false);
+			_HistoryPanel2.ResumeLayout(false);
+			_HistoryPanel1.ResumeLayout(false);
+			((ISupportInitialize)_HistoryGrid1).EndInit();
+			_HistoryGroupBox1.ResumeLayout(false);
 			panel8.ResumeLayout(false);
 			((ISupportInitialize)nyGrid).EndInit();
 			nyHistoryPanel.ResumeLayout(false);
@@ -5833,8 +5833,8 @@ namespace EvviZo
 			fkHistoryPanel.ResumeLayout(false);
 			infoMaxCheckPanel.ResumeLayout(false);
 			graphPanel.ResumeLayout(false);
-			lvd.ResumeLayout(false);
-			lss.ResumeLayout(false);
+			_HistoryTabPage2.ResumeLayout(false);
+			_HistoryTabPage1.ResumeLayout(false);
 			kenTabPage8.ResumeLayout(false);
 			kenTabPage7.ResumeLayout(false);
 			kenTab.ResumeLayout(false);
