@@ -531,7 +531,7 @@ namespace EvviZo
 		/// </summary>
 		private void SetBirthdayText(Label target)
 		{
-			string birthday = My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta.F;
+			string birthday = My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentKarte.F;
 			if (Operators.CompareString(birthday, "", false) == 0)
 			{
 				target.Text = "";
@@ -571,7 +571,7 @@ namespace EvviZo
 		/// </summary>
 		private void SetAgeText(Label target)
 		{
-			string birthday = My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta.F;
+			string birthday = My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentKarte.F;
 			if (Operators.CompareString(birthday, "", false) == 0)
 			{
 				target.Text = "";

@@ -17,44 +17,44 @@ namespace EvviZo
             {
                 string sql = string.Empty;
                 var dtsoap = new DataTable();
-                sql = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_IMAGES).Append(Texts.ImagesJoin).Append(Defines.TBL_CONSULT_HISTORY).Append(Texts.ImagesWhere).Append(Conversions.ToString(mta.Id)).Append(Texts.ImagesTail).ToString();
+                sql = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_IMAGES).Append(Texts.ImagesJoin).Append(Defines.TBL_CONSULT_HISTORY).Append(Texts.ImagesWhere).Append(Conversions.ToString(CurrentKarte.Id)).Append(Texts.ImagesTail).ToString();
                 using (var daCommandsoap = new SqlDataAdapter(sql, Defines.ConnectionString))
                 {
                     daCommandsoap.Fill(dtsoap);
                 }
                 var dt = new DataTable();
-                sql = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SCHEMA).Append(Texts.SchemaJoin).Append(Defines.TBL_CONSULT_HISTORY).Append(Texts.SchemaWhere).Append(Conversions.ToString(mta.Id)).Append(Texts.SchemaTail).ToString();
+                sql = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SCHEMA).Append(Texts.SchemaJoin).Append(Defines.TBL_CONSULT_HISTORY).Append(Texts.SchemaWhere).Append(Conversions.ToString(CurrentKarte.Id)).Append(Texts.SchemaTail).ToString();
                 using (var daCommand = new SqlDataAdapter(sql, Defines.ConnectionString))
                 {
                     daCommand.Fill(dt);
                 }
-                if (mya == null)
+                if (AttachmentTable == null)
                 {
-                    mya = new DataTable();
-                    mya.Columns.Add(Texts.ColKind, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColId, Type.GetType(Texts.TypeNameNumber));
-                    mya.Columns.Add(Texts.ColHistoryId, Type.GetType(Texts.TypeNameNumber));
-                    mya.Columns.Add(Texts.ColDate, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColRegDate, Type.GetType(Texts.TypeNameNumber));
-                    mya.Columns.Add(Texts.ColStaff, Type.GetType(Texts.TypeNameNumber));
-                    mya.Columns.Add(Texts.ColField1, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColField2, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColField3, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColField4, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColField5, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColFileName, Type.GetType(Texts.TypeNameString));
-                    mya.Columns.Add(Texts.ColSchemaId, Type.GetType(Texts.TypeNameNumber));
-                    mya.Columns.Add(Texts.ColSchemaData, Type.GetType(Texts.TypeNameBytes));
-                    mya.Columns.Add(Texts.ColLevel, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable = new DataTable();
+                    AttachmentTable.Columns.Add(Texts.ColKind, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColId, Type.GetType(Texts.TypeNameNumber));
+                    AttachmentTable.Columns.Add(Texts.ColHistoryId, Type.GetType(Texts.TypeNameNumber));
+                    AttachmentTable.Columns.Add(Texts.ColDate, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColRegDate, Type.GetType(Texts.TypeNameNumber));
+                    AttachmentTable.Columns.Add(Texts.ColStaff, Type.GetType(Texts.TypeNameNumber));
+                    AttachmentTable.Columns.Add(Texts.ColField1, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColField2, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColField3, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColField4, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColField5, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColFileName, Type.GetType(Texts.TypeNameString));
+                    AttachmentTable.Columns.Add(Texts.ColSchemaId, Type.GetType(Texts.TypeNameNumber));
+                    AttachmentTable.Columns.Add(Texts.ColSchemaData, Type.GetType(Texts.TypeNameBytes));
+                    AttachmentTable.Columns.Add(Texts.ColLevel, Type.GetType(Texts.TypeNameString));
                 }
                 else
                 {
-                    mya.Clear();
+                    AttachmentTable.Clear();
                 }
 
                 foreach (DataRow dr in dtsoap.Rows)
                 {
-                    var newRow = mya.NewRow();
+                    var newRow = AttachmentTable.NewRow();
                     string sTyp = "";
                     string docTyp = Conversions.ToString(dr[Texts.ColFileName]);
                     if (docTyp.EndsWith(Texts.ExtPdf))
@@ -85,12 +85,12 @@ namespace EvviZo
                     newRow[Texts.ColSchemaId] = DBNull.Value;
                     newRow[Texts.ColSchemaData] = DBNull.Value;
                     newRow[Texts.ColLevel] = Information.IsDBNull(dr[Texts.ImageLevel]) ? "" : Conversions.ToString(dr[Texts.ImageLevel]);
-                    mya.Rows.Add(newRow);
+                    AttachmentTable.Rows.Add(newRow);
                 }
 
                 foreach (DataRow dr in dt.Rows)
                 {
-                    var newRow = mya.NewRow();
+                    var newRow = AttachmentTable.NewRow();
                     newRow[Texts.ColKind] = Texts.InfoMemo;
                     newRow[Texts.ColId] = dr[Texts.ColId];
                     newRow[Texts.ColHistoryId] = dr[Texts.ColHistoryId];
@@ -106,7 +106,7 @@ namespace EvviZo
                     newRow[Texts.ColSchemaId] = dr[Texts.ColSchemaId];
                     newRow[Texts.ColSchemaData] = dr[Texts.ColSchemaData];
                     newRow[Texts.ColLevel] = Information.IsDBNull(dr[Texts.SchemaLevel]) ? "" : Conversions.ToString(dr[Texts.SchemaLevel]);
-                    mya.Rows.Add(newRow);
+                    AttachmentTable.Rows.Add(newRow);
                 }
             }
             catch (Exception ex)
@@ -122,15 +122,15 @@ namespace EvviZo
             {
                 StopLoadThread();
                 ClearHistoryView();
-                ShowHistory(myb);
+                ShowHistory(AttachmentList);
             }
         }
 
         private void StopLoadThread()
         {
-            if (mye != null && mye.IsAlive)
+            if (LoadThread != null && LoadThread.IsAlive)
             {
-                mye.Abort();
+                LoadThread.Abort();
                 Application.DoEvents();
                 MedicalCalcu.Sleep(50L);
             }
@@ -259,7 +259,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.SOAP:
                                     {
                                         checkName = Texts.KeySoap;
-                                        foundRows = myl.Select(Texts.FilterSoap + Conversions.ToString(pK));
+                                        foundRows = SoapTable.Select(Texts.FilterSoap + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_SOAP).Append(Texts.WhereSoap).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -268,7 +268,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.MedicalMemo:
                                     {
                                         checkName = Texts.KeyMemo;
-                                        foundRows = mwv.Select(Texts.FilterMemo + Conversions.ToString(pK));
+                                        foundRows = CommentTable.Select(Texts.FilterMemo + Conversions.ToString(pK));
                                         string sql = Texts.SqlSelect + checkName + Texts.SqlFrom + Defines.TBL_COMMENT + Texts.WhereMemo + Conversions.ToString(pK) + Texts.SqlEnd;
                                         var daCommand = new SqlDataAdapter(sql, Defines.ConnectionString);
                                         daCommand.Fill(dt);
@@ -278,7 +278,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.Treat:
                                     {
                                         checkName = Texts.KeyTreat;
-                                        foundRows = myp.Select(Texts.FilterTreat + Conversions.ToString(pK));
+                                        foundRows = TreatTable.Select(Texts.FilterTreat + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_TREAT).Append(Texts.WhereTreat).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -287,7 +287,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.BloodExam:
                                     {
                                         checkName = Texts.KeyBloodExam;
-                                        foundRows = mwa.Select(Texts.FilterBloodExam + Conversions.ToString(pK));
+                                        foundRows = BloodExamTable.Select(Texts.FilterBloodExam + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_BLOOD_EXAM).Append(Texts.WhereBloodExam).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -296,7 +296,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.FilaExam:
                                     {
                                         checkName = Texts.KeyFilaExam;
-                                        foundRows = mvi.Select(Texts.FilterFilaExam + Conversions.ToString(pK));
+                                        foundRows = FilaExamTable.Select(Texts.FilterFilaExam + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_FILA_EXAM).Append(Texts.WhereFilaExam).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -305,7 +305,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.NekoExam:
                                     {
                                         checkName = Texts.KeyNekoExam;
-                                        foundRows = mvk.Select(Texts.FilterNekoExam + Conversions.ToString(pK));
+                                        foundRows = NekoExamTable.Select(Texts.FilterNekoExam + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_NEKO_EXAM).Append(Texts.WhereNekoExam).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -314,7 +314,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.NyoExam:
                                     {
                                         checkName = Texts.KeyNyoExam;
-                                        foundRows = mvm.Select(Texts.FilterNyoExam + Conversions.ToString(pK));
+                                        foundRows = NyoExamTable.Select(Texts.FilterNyoExam + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_NYO_EXAM).Append(Texts.WhereNyoExam).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -323,7 +323,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.BenExam:
                                     {
                                         checkName = Texts.KeyBenExam;
-                                        foundRows = mvq.Select(Texts.FilterBenExam + Conversions.ToString(pK));
+                                        foundRows = BenExamTable.Select(Texts.FilterBenExam + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_BEN_EXAM).Append(Texts.WhereBenExam).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -332,7 +332,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.EtcExam:
                                     {
                                         checkName = Texts.KeyEtcExam;
-                                        foundRows = myo.Select(Texts.FilterEtcExam + Conversions.ToString(pK));
+                                        foundRows = EtcExamTable.Select(Texts.FilterEtcExam + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_ETC_EXAM).Append(Texts.WhereEtcExam).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -341,7 +341,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.Vac:
                                     {
                                         checkName = Texts.KeyVaccine;
-                                        foundRows = mup.Select(Texts.FilterVaccine + Conversions.ToString(pK));
+                                        foundRows = VaccineTable.Select(Texts.FilterVaccine + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_VACCINE).Append(Texts.WhereVaccine).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -350,7 +350,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.Fila:
                                     {
                                         checkName = Texts.KeyFilaria;
-                                        foundRows = muu.Select(Texts.FilterFilaria + Conversions.ToString(pK));
+                                        foundRows = FilariaTable.Select(Texts.FilterFilaria + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_FILARIA).Append(Texts.WhereFilaria).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -359,7 +359,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.Nomi:
                                     {
                                         checkName = Texts.KeyNomi;
-                                        foundRows = mva.Select(Texts.FilterNomi + Conversions.ToString(pK));
+                                        foundRows = NomiTable.Select(Texts.FilterNomi + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_NOMI).Append(Texts.WhereNomi).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -368,7 +368,7 @@ namespace EvviZo
                                 case ConsultTypeEnum.Kyoken:
                                     {
                                         checkName = Texts.KeyKyoken;
-                                        foundRows = mvc.Select(Texts.FilterKyoken + Conversions.ToString(pK));
+                                        foundRows = KyokenTable.Select(Texts.FilterKyoken + Conversions.ToString(pK));
                                         var daCommand = new SqlDataAdapter(new StringBuilder(Texts.SqlSelect).Append(checkName).Append(Texts.SqlFrom).Append(Defines.TBL_KYOKEN).Append(Texts.WhereKyoken).Append(Conversions.ToString(pK)).Append(Texts.SqlEnd).ToString(), Defines.ConnectionString);
                                         daCommand.Fill(dt);
                                         break;
@@ -445,8 +445,8 @@ namespace EvviZo
 
         private void LoadSubTables()
         {
-            myh = new DataTable();
-            myi = new DataTable();
+            BasicInfoTable = new DataTable();
+            InquiryTable = new DataTable();
             nag = new DataTable();
             try
             {
@@ -454,13 +454,13 @@ namespace EvviZo
                 {
                     cn.Open();
                     var aCmd = cn.CreateCommand();
-                    aCmd.CommandText = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SUB_A).Append(Texts.SqlWhereId).Append(Conversions.ToString(mta.Id)).Append(Texts.SqlEnd).ToString();
-                    myh.Load(aCmd.ExecuteReader());
+                    aCmd.CommandText = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SUB_A).Append(Texts.SqlWhereId).Append(Conversions.ToString(CurrentKarte.Id)).Append(Texts.SqlEnd).ToString();
+                    BasicInfoTable.Load(aCmd.ExecuteReader());
 
-                    aCmd.CommandText = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SUB_B).Append(Texts.SqlWhereId).Append(Conversions.ToString(mta.Id)).Append(Texts.SqlEnd).ToString();
-                    myi.Load(aCmd.ExecuteReader());
+                    aCmd.CommandText = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SUB_B).Append(Texts.SqlWhereId).Append(Conversions.ToString(CurrentKarte.Id)).Append(Texts.SqlEnd).ToString();
+                    InquiryTable.Load(aCmd.ExecuteReader());
 
-                    aCmd.CommandText = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SUB_C).Append(Texts.SqlWhereId).Append(Conversions.ToString(mta.Id)).Append(Texts.SqlEnd).ToString();
+                    aCmd.CommandText = new StringBuilder(Texts.SqlSelectAllFrom).Append(Defines.TBL_SUB_C).Append(Texts.SqlWhereId).Append(Conversions.ToString(CurrentKarte.Id)).Append(Texts.SqlEnd).ToString();
                     nag.Load(aCmd.ExecuteReader());
                 }
             }

@@ -24,14 +24,14 @@ namespace EvviZo
 			// カルテ
 			System.Data.DataRow dr = null;
 			// 篩にかけられたデータがなければ初期登録
-			if (myh.Rows.Count == 0)
+			if (BasicInfoTable.Rows.Count == 0)
 			{
 				// No row is loaded on screen, so count the records stored for this patient. A
 				// count above zero means another user has registered one since this screen loaded.
 				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scDelete.Open();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.Z + kk.ypz() + mta.w + kk.yqa(), scDelete))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.Z + kk.ypz() + CurrentKarte.w + kk.yqa(), scDelete))
 					{
 						if (Conversions.ToInteger(cmd.ExecuteScalar()) > 0)
 						{
@@ -54,12 +54,12 @@ namespace EvviZo
 			{
 				// Optimistic lock: the loaded row's update timestamp is compared with the current
 				// value in the database.
-				dr = myh.Rows[0];
+				dr = BasicInfoTable.Rows[0];
 				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scExclusive.Open();
 					var dt = new System.Data.DataTable();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxj() + global::w.ac.Z + kk.ypz() + mta.w + kk.yqa(), scExclusive))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxj() + global::w.ac.Z + kk.ypz() + CurrentKarte.w + kk.yqa(), scExclusive))
 					{
 						dt.Load(cmd.ExecuteReader());
 					}
@@ -84,7 +84,7 @@ namespace EvviZo
 					}
 				}
 			}
-			var f = new DialogEkarteBasicInfo(mta.w, dr);
+			var f = new DialogEkarteBasicInfo(CurrentKarte.w, dr);
 			// Reload only when the dialog saved (OK), so the screen reflects the change.
 			if (f.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
 			{
@@ -104,12 +104,12 @@ namespace EvviZo
 				return;
 			}
 			System.Data.DataRow dr = null;
-			if (myi.Rows.Count == 0)
+			if (InquiryTable.Rows.Count == 0)
 			{
 				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scDelete.Open();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.I + kk.ypz() + mta.w + kk.yqa(), scDelete))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.I + kk.ypz() + CurrentKarte.w + kk.yqa(), scDelete))
 					{
 						if (Conversions.ToInteger(cmd.ExecuteScalar()) > 0)
 						{
@@ -128,12 +128,12 @@ namespace EvviZo
 			{
 				// The row held on screen is the one passed to the dialog, and its timestamp is the
 				// value compared below.
-				dr = myi.Rows[0];
+				dr = InquiryTable.Rows[0];
 				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scExclusive.Open();
 					var dt = new System.Data.DataTable();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxc() + global::w.ac.I + kk.ypz() + mta.w + kk.yqa(), scExclusive))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxc() + global::w.ac.I + kk.ypz() + CurrentKarte.w + kk.yqa(), scExclusive))
 					{
 						dt.Load(cmd.ExecuteReader());
 					}
@@ -156,7 +156,7 @@ namespace EvviZo
 					}
 				}
 			}
-			var f = new DialogEkarteInquiry(mta.w, dr);
+			var f = new DialogEkarteInquiry(CurrentKarte.w, dr);
 			if (f.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
 			{
 				this.wtk();
@@ -175,17 +175,17 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// Loads the template row into mzl. On failure a message is shown and mzl stays an empty
+		/// Loads the template row into TemplateTable. On failure a message is shown and TemplateTable stays an empty
 		/// table, so readers of it return their defaults.
 		/// </summary>
 		private void wtn()
 		{
 			try
 			{
-				mzl = new System.Data.DataTable();
+				TemplateTable = new System.Data.DataTable();
 				using (var da = new System.Data.SqlClient.SqlDataAdapter(kk.ypv() + global::w.ac.wG + kk.yqa(), global::w.ac.ConnectionString2))
 				{
-					da.Fill(mzl);
+					da.Fill(TemplateTable);
 				}
 			}
 			catch (Exception ex)
@@ -205,7 +205,7 @@ namespace EvviZo
 			string result = "";
 			try
 			{
-				result = Conversions.ToString(mzl.Rows[0][(string)kk.anwq()]);
+				result = Conversions.ToString(TemplateTable.Rows[0][(string)kk.anwq()]);
 			}
 			catch (Exception ex)
 			{
@@ -221,7 +221,7 @@ namespace EvviZo
 			string result = "";
 			try
 			{
-				result = Conversions.ToString(mzl.Rows[0][(string)kk.anwp()]);
+				result = Conversions.ToString(TemplateTable.Rows[0][(string)kk.anwp()]);
 			}
 			catch (Exception ex)
 			{
@@ -234,15 +234,15 @@ namespace EvviZo
 
 		/// <summary>
 		/// Builds the chart text for record a. When b is true, each section is included only if its
-		/// mzp flag is set. When b is false, every section is included. Sections that return "" are
+		/// HistoryFilterShown flag is set. When b is false, every section is included. Sections that return "" are
 		/// skipped.
 		/// </summary>
 		private string wq(int a, bool b)
 		{
 			var ret = new System.Text.StringBuilder();
-			// Output order is fixed: mzp[0], [1], [5], [6], [3], [4], then [2], which is not index
+			// Output order is fixed: HistoryFilterShown[0], [1], [5], [6], [3], [4], then [2], which is not index
 			// order.
-			if (!b || this.mzp[0])
+			if (!b || this.HistoryFilterShown[0])
 			{
 				string s = this.RenderSingleConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -250,7 +250,7 @@ namespace EvviZo
 					ret.Append(s);
 				}
 			}
-			if (!b || this.mzp[1])
+			if (!b || this.HistoryFilterShown[1])
 			{
 				string s = this.RenderSummaryConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -298,7 +298,7 @@ namespace EvviZo
 						// separator. An empty string yields an empty list.
 						consultProcedureList.AddRange(Strings.Split(consultProcedures, (string)kk.ypl(), -1, CompareMethod.Binary));
 					}
-					if (!b || this.mzp[5])
+					if (!b || this.HistoryFilterShown[5])
 					{
 						string s = this.a(consultProcedureList, consultMemo, a, b);
 						if (Operators.CompareString(s, "", false) != 0)
@@ -306,7 +306,7 @@ namespace EvviZo
 							ret.Append(s);
 						}
 					}
-					if (!b || this.mzp[6])
+					if (!b || this.HistoryFilterShown[6])
 					{
 						string s = this.BuildSteroidHtml(consultProcedureList, a, b);
 						if (Operators.CompareString(s, "", false) != 0)
@@ -316,7 +316,7 @@ namespace EvviZo
 					}
 				}
 			}
-			if (!b || this.mzp[3])
+			if (!b || this.HistoryFilterShown[3])
 			{
 				string s = this.RenderDetailConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -324,7 +324,7 @@ namespace EvviZo
 					ret.Append(s);
 				}
 			}
-			if (!b || this.mzp[4])
+			if (!b || this.HistoryFilterShown[4])
 			{
 				string s = this.RenderAttachmentConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -347,7 +347,7 @@ namespace EvviZo
 					{
 						consultProcedureList.AddRange(Strings.Split(consultProcedures, (string)kk.ypl(), -1, CompareMethod.Binary));
 					}
-					if (!b || this.mzp[2])
+					if (!b || this.HistoryFilterShown[2])
 					{
 						string s = this.RenderNoteConsult(a, b);
 						if (Operators.CompareString(s, "", false) != 0)
@@ -399,25 +399,25 @@ namespace EvviZo
 				int head01_start = info.LastIndexOf((string)kk.ansu(), head01) + ((string)kk.ansu()).Length;
 				// Each insert shifts later text, which is why each following heading is searched
 				// again in the updated string.
-				info = info.Insert(head01_start, kk.anwl() + this.mxi + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head01_start, kk.anwl() + this.CertificateLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 			int head02 = info.IndexOf((string)kk.abtz());
 			if (head02 > 0)
 			{
 				int head02_start = info.LastIndexOf((string)kk.ansu(), head02) + ((string)kk.ansu()).Length;
-				info = info.Insert(head02_start, kk.anwl() + this.mxk + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head02_start, kk.anwl() + this.LabelLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 			int head03 = info.IndexOf((string)kk.abub());
 			if (head03 > 0)
 			{
 				int head03_start = info.LastIndexOf((string)kk.ansu(), head03) + ((string)kk.ansu()).Length;
-				info = info.Insert(head03_start, kk.anwl() + this.mxj + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head03_start, kk.anwl() + this.EditLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 			int head04 = info.IndexOf((string)kk.abud());
 			if (head04 > 0)
 			{
 				int head04_start = info.LastIndexOf((string)kk.ansu(), head04) + ((string)kk.ansu()).Length;
-				info = info.Insert(head04_start, kk.anwl() + this.mxl + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head04_start, kk.anwl() + this.DeleteLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 		}
 
@@ -505,7 +505,7 @@ namespace EvviZo
 				string ekarteBody = "";
 				try
 				{
-					ekarteBody = Conversions.ToString(this.mzl.Rows[0][(string)kk.anwb()]);
+					ekarteBody = Conversions.ToString(this.TemplateTable.Rows[0][(string)kk.anwb()]);
 				}
 				catch (Exception ex)
 				{
@@ -644,7 +644,7 @@ namespace EvviZo
 				string actionMemo = "";
 				try
 				{
-					actionMemo = Conversions.ToString(this.mzl.Rows[0][(string)kk.anvx()]);
+					actionMemo = Conversions.ToString(this.TemplateTable.Rows[0][(string)kk.anvx()]);
 				}
 				catch (Exception ex)
 				{

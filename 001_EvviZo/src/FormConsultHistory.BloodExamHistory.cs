@@ -9,7 +9,7 @@ namespace EvviZo
 		private string GetPeriodText()
 		{
 			string t = "";
-			string dateText = this.mta.F;
+			string dateText = this.CurrentKarte.F;
 			if (Operators.CompareString(dateText, "", false) != 0) {
 				string[] parts = dateText.Split('/');
 				switch (parts.Length) {
@@ -48,7 +48,7 @@ namespace EvviZo
 		private string GetAgeText()
 		{
 			string t = "";
-			string dateText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta.F;
+			string dateText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentKarte.F;
 			if (Operators.CompareString(dateText, "", false) != 0) {
 				string[] parts = dateText.Split('/');
 				switch (parts.Length) {
@@ -82,16 +82,16 @@ namespace EvviZo
 
 		private void LoadBenExamHistory()
 		{
-			this.mvq.Clear();
+			this.BenExamTable.Clear();
 			try {
 				string sql = "";
 				sql = sql + "Select * from " + global::w.ac.TBL_CONSULT_HISTORY + " A";
 				sql = sql + " inner join " + global::w.ac.TBL_BEN_EXAM + " B";
-				sql = sql + " on A.ben_id=" + Conversions.ToString(this.mta.w);
+				sql = sql + " on A.ben_id=" + Conversions.ToString(this.CurrentKarte.w);
 				sql = sql + " and A.ben_exam_id = B.ben_exam_id and A.delete_date is null and B.delete_date is null";
 
 				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
-				adapter.Fill(this.mvq);
+				adapter.Fill(this.BenExamTable);
 			} catch (Exception exception) {
 				ProjectData.SetProjectError(exception);
 				Exception ex = exception;
@@ -102,8 +102,8 @@ namespace EvviZo
 
 		private void HideLabelToolTip(object sender, System.EventArgs e)
 		{
-			this.mvr.Hide();
-			this.mvr.SetToolTip((System.Windows.Forms.Label)sender, "");
+			this.LabelTooltip.Hide();
+			this.LabelTooltip.SetToolTip((System.Windows.Forms.Label)sender, "");
 		}
 
 		private C1.C1Report.C1Report CreateSymptomReport(string pathReport, System.Data.DataRow r)
@@ -167,7 +167,7 @@ namespace EvviZo
 
 		private void LoadBloodTestMaster()
 		{
-			this.mvz.Clear();
+			this.BloodTestTable.Clear();
 			try {
 				string sql = "";
 				sql = sql + " select ";
@@ -194,7 +194,7 @@ namespace EvviZo
 				sql = sql + " order by format.code,info.code,name.code";
 
 				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString2);
-				adapter.Fill(this.mvz);
+				adapter.Fill(this.BloodTestTable);
 			} catch (Exception exception) {
 				ProjectData.SetProjectError(exception);
 				Exception ex = exception;
@@ -205,13 +205,13 @@ namespace EvviZo
 
 		private void ReloadBloodExamHistory()
 		{
-			this.LoadBloodExamHistory(this.mta.w);
+			this.LoadBloodExamHistory(this.CurrentKarte.w);
 			this.wra();
 		}
 
 		private void LoadBloodExamHistory(int ben_id)
 		{
-			this.mwa.Clear();
+			this.BloodExamTable.Clear();
 			try {
 				string sql = "";
 				sql = sql + "Select * from " + global::w.ac.TBL_CONSULT_HISTORY + " A";
@@ -220,7 +220,7 @@ namespace EvviZo
 				sql = sql + " and A.ben_exam_id = B.ben_exam_id and A.delete_date is null and B.delete_date is null";
 
 				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, global::w.ac.ConnectionString1);
-				adapter.Fill(this.mwa);
+				adapter.Fill(this.BloodExamTable);
 			} catch (Exception exception) {
 				ProjectData.SetProjectError(exception);
 				Exception ex = exception;
@@ -253,17 +253,17 @@ namespace EvviZo
 
 			int col_index = f.Cols["sel_check"].Index;
 
-			this.mwe = f.GetCellCheck(row, col_index);
+			this.RecordedCheck = f.GetCellCheck(row, col_index);
 
 			//子ノードのチェック状態を記録しておく
 			C1.Win.C1FlexGrid.Node node = f.Rows[row].Node;
 			if (node.Children > 0) {
-				this.mwf.Clear();
+				this.RecordedChildChecks.Clear();
 				checked {
 					int n = node.Children - 1;
 					for (int r = 0; r <= n; r++) {
 						C1.Win.C1FlexGrid.CheckEnum ch = f.GetCellCheck((row + 1) + r, col_index);
-						this.mwf.Add(ch);
+						this.RecordedChildChecks.Add(ch);
 					}
 				}
 			}
@@ -275,9 +275,9 @@ namespace EvviZo
 			if (e.Row == grid.Row && (e.Col == grid.Cols["tmp_criteria"].Index | e.Col == grid.Cols["sel_criteria_check"].Index)) {
 				object v = grid[grid.Row, grid.Cols["tmp_criteria"].Index];
 				if (Operators.ConditionalCompareObjectEqual(v, "<", false)) {
-					e.Style = grid.Styles[FormConsultHistory.msv];
+					e.Style = grid.Styles[FormConsultHistory.CriteriaBelowStyle];
 				} else if (Operators.ConditionalCompareObjectEqual(v, ">", false)) {
-					e.Style = grid.Styles[FormConsultHistory.msw];
+					e.Style = grid.Styles[FormConsultHistory.CriteriaAboveStyle];
 				} else {
 					e.DrawCell();
 				}
@@ -307,7 +307,7 @@ namespace EvviZo
 					double dbl_val = Conversions.ToDouble(val);
 
 					System.Data.DataRow[] sr;
-					sr = this.mvz.Select("blood_test_code=" + Conversions.ToString(code));
+					sr = this.BloodTestTable.Select("blood_test_code=" + Conversions.ToString(code));
 					System.Data.DataRow r = sr[0];
 
 					string upper;
@@ -381,9 +381,9 @@ namespace EvviZo
 			object v = f[f.Row, f.Cols["tmp_criteria" + Conversions.ToString(n)].Index];
 
 			if (Operators.ConditionalCompareObjectEqual(v, "<", false)) {
-				e.Style = f.Styles[FormConsultHistory.msx];
+				e.Style = f.Styles[FormConsultHistory.NumberedCriteriaBelowStyle];
 			} else if (Operators.ConditionalCompareObjectEqual(v, ">", false)) {
-				e.Style = f.Styles[FormConsultHistory.msy];
+				e.Style = f.Styles[FormConsultHistory.NumberedCriteriaAboveStyle];
 			} else {
 				e.DrawCell();
 			}
@@ -410,7 +410,7 @@ namespace EvviZo
 			sqlcmd += ",";
 			sqlcmd += global::w.ac.TBL_CONSULT_HISTORY + " A";
 			sqlcmd += " where ";
-			sqlcmd += "A.ben_id=" + Conversions.ToString(this.mta.w);
+			sqlcmd += "A.ben_id=" + Conversions.ToString(this.CurrentKarte.w);
 			sqlcmd += " and A.ben_exam_id = B.ben_exam_id";
 			sqlcmd += " order by blood_exam_id desc";
 			using (System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sqlcmd, global::w.ac.ConnectionString1)) {
@@ -535,7 +535,7 @@ namespace EvviZo
 		private void OnGraphRequested(object sender, System.EventArgs e)
 		{
 			this.__n2c624232cdd221771294dfbb(true);
-			this.mwq = true;
+			this.GraphRequested = true;
 			this.TimerGraph.Enabled = true;
 		}
 

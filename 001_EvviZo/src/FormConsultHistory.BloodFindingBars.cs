@@ -85,7 +85,7 @@ namespace EvviZo
 			{
 				var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				var field = new global::C1.C1Report.Field();
-				field = detail.Fields.Add((string)kk.aorj(), "", left, top, msr, mss);
+				field = detail.Fields.Add((string)kk.aorj(), "", left, top, LargeBarWidth, LargeBarHeight);
 				field.BackColor = System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -100,7 +100,7 @@ namespace EvviZo
 				if (global::Microsoft.VisualBasic.Information.IsNumeric(text))
 				{
 					var markSize = new System.Drawing.Size(50, 50);
-					int markTop = (int)Math.Round(top + mss / 2.0 - markSize.Height / 2.0);
+					int markTop = (int)Math.Round(top + LargeBarHeight / 2.0 - markSize.Height / 2.0);
 					int markLeft;
 					if (Conversions.ToDouble(text) < lower)
 					{
@@ -114,7 +114,7 @@ namespace EvviZo
 					}
 					else if (Conversions.ToDouble(text) > upper)
 					{
-						markLeft = (int)Math.Round(left + msr - markSize.Width / 2.0);
+						markLeft = (int)Math.Round(left + LargeBarWidth - markSize.Width / 2.0);
 						field = detail.Fields.Add("", "", markLeft, markTop, markSize.Width, markSize.Height);
 						field.ShapeType = global::C1.C1Report.ShapeType.Rectangle;
 						field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
@@ -150,19 +150,19 @@ namespace EvviZo
 					axisMin = 0.0;
 				}
 				double axisMax = ((lower == 0.0) ? (upper + scale / 3.0) : (upper + halfSpan));
-				int lowWidth = (int)Math.Round((lower - axisMin) * msr / (axisMax - axisMin));
-				int highWidth = (int)Math.Round((axisMax - upper) * msr / (axisMax - axisMin));
+				int lowWidth = (int)Math.Round((lower - axisMin) * LargeBarWidth / (axisMax - axisMin));
+				int highWidth = (int)Math.Round((axisMax - upper) * LargeBarWidth / (axisMax - axisMin));
 				var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				global::C1.C1Report.Field field = new global::C1.C1Report.Field();
-				field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, mss);
+				field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, LargeBarHeight);
 				field.BackColor = lowColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
-				field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, msr - lowWidth - highWidth, mss);
+				field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, LargeBarWidth - lowWidth - highWidth, LargeBarHeight);
 				field.BackColor = System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
-				field = detail.Fields.Add((string)kk.aorj(), "", left + msr - highWidth, top, highWidth, mss);
+				field = detail.Fields.Add((string)kk.aorj(), "", left + LargeBarWidth - highWidth, top, highWidth, LargeBarHeight);
 				field.BackColor = highColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -177,16 +177,16 @@ namespace EvviZo
 					if (global::Microsoft.VisualBasic.Information.IsNumeric(text))
 					{
 						var markSize = new System.Drawing.Size(50, 50);
-						int markLeft = (int)Math.Round(left + (Conversions.ToDouble(text) - axisMin) * msr / (axisMax - axisMin) - markSize.Width / 2.0);
+						int markLeft = (int)Math.Round(left + (Conversions.ToDouble(text) - axisMin) * LargeBarWidth / (axisMax - axisMin) - markSize.Width / 2.0);
 						if (markLeft <= left)
 						{
 							markLeft = (int)Math.Round(left - markSize.Width / 2.0);
 						}
-						else if (markLeft >= left + msr)
+						else if (markLeft >= left + LargeBarWidth)
 						{
-							markLeft = (int)Math.Round(left + msr - markSize.Width / 2.0);
+							markLeft = (int)Math.Round(left + LargeBarWidth - markSize.Width / 2.0);
 						}
-						int markTop = (int)Math.Round(top + mss / 2.0 - markSize.Height / 2.0);
+						int markTop = (int)Math.Round(top + LargeBarHeight / 2.0 - markSize.Height / 2.0);
 						field = detail.Fields.Add("", "", markLeft, markTop, markSize.Width, markSize.Height);
 						field.ShapeType = global::C1.C1Report.ShapeType.Rectangle;
 						field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
@@ -231,16 +231,16 @@ namespace EvviZo
 			double scale = doubled * 1.5;
 			double startValue = ((lower < scale / 4.0) ? 0.0 : (lower - scale / 4.0));
 			double axisMin = startValue;
-			int lowWidth = (int)Math.Round((lower - axisMin) * msr / scale);
+			int lowWidth = (int)Math.Round((lower - axisMin) * LargeBarWidth / scale);
 			int highWidth = 0;
 
 			var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 			var field = new global::C1.C1Report.Field();
-			field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, mss);
+			field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, LargeBarHeight);
 			field.BackColor = lowColor;
 			field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 			field.SetZOrder(true);
-			field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, msr - lowWidth - highWidth, mss);
+			field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, LargeBarWidth - lowWidth - highWidth, LargeBarHeight);
 			field.BackColor = System.Drawing.Color.White;
 			field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 			field.SetZOrder(true);
@@ -257,16 +257,16 @@ namespace EvviZo
 				if (global::Microsoft.VisualBasic.Information.IsNumeric(text))
 				{
 					var markSize = new System.Drawing.Size(50, 50);
-					int markLeft = (int)Math.Round(left + (Conversions.ToDouble(text) - axisMin) * msr / scale - markSize.Width / 2.0);
+					int markLeft = (int)Math.Round(left + (Conversions.ToDouble(text) - axisMin) * LargeBarWidth / scale - markSize.Width / 2.0);
 					if (markLeft <= left)
 					{
 						markLeft = (int)Math.Round(left - markSize.Width / 2.0);
 					}
-					else if (markLeft >= left + msr)
+					else if (markLeft >= left + LargeBarWidth)
 					{
-						markLeft = (int)Math.Round(left + msr - markSize.Width / 2.0);
+						markLeft = (int)Math.Round(left + LargeBarWidth - markSize.Width / 2.0);
 					}
-					int markTop = (int)Math.Round(top + mss / 2.0 - markSize.Height / 2.0);
+					int markTop = (int)Math.Round(top + LargeBarHeight / 2.0 - markSize.Height / 2.0);
 					field = detail.Fields.Add("", "", markLeft, markTop, markSize.Width, markSize.Height);
 					field.ShapeType = global::C1.C1Report.ShapeType.Rectangle;
 					field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
@@ -306,21 +306,21 @@ namespace EvviZo
 			double scale = upper * 1.5;
 			double startValue = ((lower < scale / 4.0) ? 0.0 : (lower - scale / 4.0));
 			double axisMin = startValue;
-			int lowWidth = (int)Math.Round((lower - axisMin) * msr / scale);
+			int lowWidth = (int)Math.Round((lower - axisMin) * LargeBarWidth / scale);
 			double endValue = ((lower != 0.0) ? (upper + scale / 4.0) : (upper + scale / 3.0));
 			double axisMax = endValue;
-			int highWidth = (int)Math.Round((axisMax - upper) * msr / scale);
+			int highWidth = (int)Math.Round((axisMax - upper) * LargeBarWidth / scale);
 			var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 			var field = new global::C1.C1Report.Field();
-			field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, mss);
+			field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, LargeBarHeight);
 			field.BackColor = lowColor;
 			field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 			field.SetZOrder(true);
-			field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, msr - lowWidth - highWidth, mss);
+			field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, LargeBarWidth - lowWidth - highWidth, LargeBarHeight);
 			field.BackColor = System.Drawing.Color.White;
 			field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 			field.SetZOrder(true);
-			field = detail.Fields.Add((string)kk.aorj(), "", left + msr - highWidth, top, highWidth, mss);
+			field = detail.Fields.Add((string)kk.aorj(), "", left + LargeBarWidth - highWidth, top, highWidth, LargeBarHeight);
 			field.BackColor = highColor;
 			field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 			field.SetZOrder(true);
@@ -337,16 +337,16 @@ namespace EvviZo
 				if (global::Microsoft.VisualBasic.Information.IsNumeric(text))
 				{
 					var markSize = new System.Drawing.Size(50, 50);
-					int markLeft = (int)Math.Round(left + (Conversions.ToDouble(text) - axisMin) * msr / scale - markSize.Width / 2.0);
+					int markLeft = (int)Math.Round(left + (Conversions.ToDouble(text) - axisMin) * LargeBarWidth / scale - markSize.Width / 2.0);
 					if (markLeft <= left)
 					{
 						markLeft = (int)Math.Round(left - markSize.Width / 2.0);
 					}
-					else if (markLeft >= left + msr)
+					else if (markLeft >= left + LargeBarWidth)
 					{
-						markLeft = (int)Math.Round(left + msr - markSize.Width / 2.0);
+						markLeft = (int)Math.Round(left + LargeBarWidth - markSize.Width / 2.0);
 					}
-					int markTop = (int)Math.Round(top + mss / 2.0 - markSize.Height / 2.0);
+					int markTop = (int)Math.Round(top + LargeBarHeight / 2.0 - markSize.Height / 2.0);
 					field = detail.Fields.Add("", "", markLeft, markTop, markSize.Width, markSize.Height);
 					field.ShapeType = global::C1.C1Report.ShapeType.Rectangle;
 					field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
@@ -429,7 +429,7 @@ namespace EvviZo
 			{
 				var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				var field = new global::C1.C1Report.Field();
-				field = detail.Fields.Add((string)kk.aorj(), "", left, top, mst, msu);
+				field = detail.Fields.Add((string)kk.aorj(), "", left, top, SmallBarWidth, SmallBarHeight);
 				field.BackColor = System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -454,7 +454,7 @@ namespace EvviZo
 						}
 						else if (Conversions.ToDouble(text) > upper)
 						{
-							markLeft = (int)Math.Round(left + mst - markSize.Width / 2.0);
+							markLeft = (int)Math.Round(left + SmallBarWidth - markSize.Width / 2.0);
 						}
 						else
 						{
@@ -480,19 +480,19 @@ namespace EvviZo
 					axisMin = 0.0;
 				}
 				double axisMax = ((lower == 0.0) ? (upper + scale / 3.0) : (upper + halfSpan));
-				int lowWidth = (int)Math.Round((lower - axisMin) * mst / (axisMax - axisMin));
-				int highWidth = (int)Math.Round((axisMax - upper) * mst / (axisMax - axisMin));
+				int lowWidth = (int)Math.Round((lower - axisMin) * SmallBarWidth / (axisMax - axisMin));
+				int highWidth = (int)Math.Round((axisMax - upper) * SmallBarWidth / (axisMax - axisMin));
 				var detail = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				global::C1.C1Report.Field field = new global::C1.C1Report.Field();
-				field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, msu);
+				field = detail.Fields.Add((string)kk.aorj(), "", left, top, lowWidth, SmallBarHeight);
 				field.BackColor = lowColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
-				field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, mst - lowWidth - highWidth, msu);
+				field = detail.Fields.Add((string)kk.aorj(), "", left + lowWidth, top, SmallBarWidth - lowWidth - highWidth, SmallBarHeight);
 				field.BackColor = System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
-				field = detail.Fields.Add((string)kk.aorj(), "", left + mst - highWidth, top, highWidth, msu);
+				field = detail.Fields.Add((string)kk.aorj(), "", left + SmallBarWidth - highWidth, top, highWidth, SmallBarHeight);
 				field.BackColor = highColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -508,14 +508,14 @@ namespace EvviZo
 					{
 						double measured = Conversions.ToDouble(text);
 						var markSize = new System.Drawing.Size(100, 100);
-						int markLeft = (int)Math.Round(left + (measured - axisMin) * mst / (axisMax - axisMin));
+						int markLeft = (int)Math.Round(left + (measured - axisMin) * SmallBarWidth / (axisMax - axisMin));
 						if (markLeft <= left)
 						{
 							markLeft = (int)Math.Round(left - markSize.Width / 2.0);
 						}
-						else if (markLeft >= left + mst)
+						else if (markLeft >= left + SmallBarWidth)
 						{
-							markLeft = (int)Math.Round(left + mst - markSize.Width / 2.0);
+							markLeft = (int)Math.Round(left + SmallBarWidth - markSize.Width / 2.0);
 						}
 						else
 						{

@@ -39,7 +39,7 @@ namespace EvviZo
 				startTemp = 0d;
 			}
 			start = startTemp;
-			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((limit - start) * mst / span));
+			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((limit - start) * SmallBarWidth / span));
 			if (limit != 0d)
 			{
 				endTemp = baseValue + span / 4d;
@@ -54,11 +54,11 @@ namespace EvviZo
 				var section = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				field = new global::C1.C1Report.Field();
 
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left, top, lowWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left, top, lowWidth, SmallBarHeight);
 				field.BackColor = lowColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, mst - lowWidth - highWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, SmallBarWidth - lowWidth - highWidth, SmallBarHeight);
 				field.BackColor = global::System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -82,14 +82,14 @@ namespace EvviZo
 
 						number = Conversions.ToDouble(text);
 						markSize = new global::System.Drawing.Size(100, 100);
-						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
+						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * SmallBarWidth / span));
 						if (markLeft <= left)
 						{
 							markLeft = System.Convert.ToInt32(Math.Round(left - markSize.Width / 2d));
 						}
-						else if (markLeft >= left + mst)
+						else if (markLeft >= left + SmallBarWidth)
 						{
-							markLeft = System.Convert.ToInt32(Math.Round(left + mst - markSize.Width / 2d));
+							markLeft = System.Convert.ToInt32(Math.Round(left + SmallBarWidth - markSize.Width / 2d));
 						}
 						else
 						{
@@ -139,7 +139,7 @@ namespace EvviZo
 				startTemp = 0d;
 			}
 			start = startTemp;
-			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((baseValue - start) * mst / span));
+			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((baseValue - start) * SmallBarWidth / span));
 			if (baseValue != 0d)
 			{
 				endTemp = limit + span / 4d;
@@ -149,17 +149,17 @@ namespace EvviZo
 				endTemp = limit + span / 3d;
 			}
 			end = endTemp;
-			highWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((end - limit) * mst / span));
+			highWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((end - limit) * SmallBarWidth / span));
 			{
 				var section = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 
 				field = new global::C1.C1Report.Field();
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, mst - lowWidth - highWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, SmallBarWidth - lowWidth - highWidth, SmallBarHeight);
 				field.BackColor = global::System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
 
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + mst - highWidth, top, highWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + SmallBarWidth - highWidth, top, highWidth, SmallBarHeight);
 				field.BackColor = highColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -183,14 +183,14 @@ namespace EvviZo
 
 						number = Conversions.ToDouble(text);
 						markSize = new global::System.Drawing.Size(100, 100);
-						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
+						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * SmallBarWidth / span));
 						if (markLeft <= left)
 						{
 							markLeft = System.Convert.ToInt32(Math.Round(left - markSize.Width / 2d));
 						}
-						else if (markLeft >= left + mst)
+						else if (markLeft >= left + SmallBarWidth)
 						{
-							markLeft = System.Convert.ToInt32(Math.Round(left + mst - markSize.Width / 2d));
+							markLeft = System.Convert.ToInt32(Math.Round(left + SmallBarWidth - markSize.Width / 2d));
 						}
 						else
 						{
@@ -240,7 +240,7 @@ namespace EvviZo
 			label.BackColor = global::System.Drawing.Color.Transparent;
 			label.SetZOrder(true);
 			int lineCount;
-			lineCount = System.Convert.ToInt32(Math.Round((double)height / (double)mwx));
+			lineCount = System.Convert.ToInt32(Math.Round((double)height / (double)LineHeight));
 			if (Operators.CompareString(title, (string)global::g.kk.aojx(), false) == 0)
 			{
 				if (lineCount > 7)
@@ -446,7 +446,7 @@ namespace EvviZo
 				return;
 			}
 
-			var time = mta.aao;
+			var time = CurrentKarte.aao;
 			if (!global::w.ClinicSettings.xiq())
 			{
 				int hNum, mNum;
@@ -498,7 +498,7 @@ namespace EvviZo
 
 		private void yH(object sender, global::System.EventArgs e)
 		{
-			var dialog = new DialogSysCoordVFile(mta.aao, mta.c, wqv());
+			var dialog = new DialogSysCoordVFile(CurrentKarte.aao, CurrentKarte.c, wqv());
 			dialog.ShowDialog(this);
 		}
 
@@ -507,7 +507,7 @@ namespace EvviZo
 			var grid = (global::C1.Win.C1FlexGrid.C1FlexGrid)sender;
 			if (e.Button == global::System.Windows.Forms.MouseButtons.Right && grid.MouseRow >= grid.Rows.Fixed)
 			{
-				mwz = grid;
+				ContextMenuGrid = grid;
 
 				if (grid.Rows.Fixed == grid.Rows.Count - 1)
 				{
@@ -545,7 +545,7 @@ namespace EvviZo
 				{
 					connection.Open();
 
-					var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_CONSULT_HISTORY, global::g.kk.ypz(), Conversions.ToString(mta.w), global::g.kk.amzw(), (key ?? "").Replace("'", "''"), global::g.kk.aapp() };
+					var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_CONSULT_HISTORY, global::g.kk.ypz(), Conversions.ToString(CurrentKarte.w), global::g.kk.amzw(), (key ?? "").Replace("'", "''"), global::g.kk.aapp() };
 					var command = new global::System.Data.SqlClient.SqlCommand(string.Concat(SQL), connection);
 					exists = Conversions.ToInteger(command.ExecuteScalar()) > 0;
 				}
@@ -584,7 +584,7 @@ namespace EvviZo
 			var exists = false;
 			using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
-				var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_VACCINE, global::g.kk.ypz(), Conversions.ToString(mta.w), global::g.kk.anee(), (key ?? "").Replace("'", "''"), global::g.kk.aoqb(), Conversions.ToString(number), global::g.kk.yqa() };
+				var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_VACCINE, global::g.kk.ypz(), Conversions.ToString(CurrentKarte.w), global::g.kk.anee(), (key ?? "").Replace("'", "''"), global::g.kk.aoqb(), Conversions.ToString(number), global::g.kk.yqa() };
 				var command = new global::System.Data.SqlClient.SqlCommand(string.Concat(SQL), connection);
 
 				try

@@ -111,7 +111,7 @@ namespace EvviZo {
                     global::g.kk.anoh(),
                     global::w.ac.TBL_CONSULT_HISTORY,
                     global::g.kk.aopj(),
-                    Conversions.ToString(mta.w),
+                    Conversions.ToString(CurrentKarte.w),
                     global::g.kk.amzw(),
                     (keyValue ?? "").Replace("'", "''"),
                     global::g.kk.aapp()
@@ -538,7 +538,7 @@ namespace EvviZo {
                 global::g.kk.acfz(),
                 Conversions.ToString(itemId)
             };
-            System.Data.DataRow[] rows = mvz.Select(string.Concat(filterParts));
+            System.Data.DataRow[] rows = BloodTestTable.Select(string.Concat(filterParts));
             if ((rows.Length != 0))
             {
                 System.Data.DataRow row = rows[0];

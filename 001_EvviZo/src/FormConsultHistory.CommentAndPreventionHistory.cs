@@ -23,9 +23,9 @@ namespace EvviZo
 		{
 			bool isEdited = false;
 			System.Data.DataRow commentRow = null;
-			if (!(mwr == null || mwr.Rows.Count == 0) && mwr.Select(g.kk.anob() + Conversions.ToString(consultId)).Length != 0)
+			if (!(CommentTable == null || CommentTable.Rows.Count == 0) && CommentTable.Select(g.kk.anob() + Conversions.ToString(consultId)).Length != 0)
 			{
-				commentRow = mwr.Select(g.kk.anob() + Conversions.ToString(consultId))[0];
+				commentRow = CommentTable.Select(g.kk.anob() + Conversions.ToString(consultId))[0];
 			}
 			else
 			{
@@ -67,7 +67,7 @@ namespace EvviZo
 			commentData.is_op = Conversions.ToBoolean(commentRow[(string)g.kk.anrv()]);
 			commentData.is_anesthesia = Conversions.ToBoolean(commentRow[(string)g.kk.anrw()]);
 			commentData.co_update = Conversions.ToString(commentRow[(string)g.kk.anom()]);
-			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(commentData, mta.w);
+			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(commentData, CurrentKarte.w);
 
 			dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(DialogConsultComment_FormClosing);
 			dialog.ShowDialog();
@@ -143,7 +143,7 @@ namespace EvviZo
 							// 新規に相談を登録した場合は、最終来院日を更新する
 							if (commentData.is_update_lastvisit)
 							{
-								command.CommandText = g.kk.yyj() + w.ac.TBL_CUSTDATA + g.kk.agis() + commentData.comment_date + g.kk.alby() + Conversions.ToString(mta.aam);
+								command.CommandText = g.kk.yyj() + w.ac.TBL_CUSTDATA + g.kk.agis() + commentData.comment_date + g.kk.alby() + Conversions.ToString(CurrentKarte.aam);
 								command.ExecuteNonQuery();
 							}
 
@@ -236,13 +236,13 @@ namespace EvviZo
 
 		private void LoadVaccineHistory()
 		{
-			mup.Clear();
+			VaccineTable.Clear();
 			try
 			{
 				string sql = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.anmp() + w.ac.TBL_CONSULT_HISTORY + g.kk.apfy();
-				sql = sql + g.kk.apfz() + Conversions.ToString(mta.w) + g.kk.anmr();
+				sql = sql + g.kk.apfz() + Conversions.ToString(CurrentKarte.w) + g.kk.anmr();
 				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
-				adapter.Fill(mup);
+				adapter.Fill(VaccineTable);
 			}
 			catch (Exception ex)
 			{
@@ -254,12 +254,12 @@ namespace EvviZo
 		{
 			DropDownSelectDate dropDown = (DropDownSelectDate)sender;
 			System.Drawing.Point location = dropDown.Location;
-			mun = dropDown.is_new_today;
-			muo = dropDown.is_new_setday;
+			IsNewToday = dropDown.is_new_today;
+			IsNewSetDay = dropDown.is_new_setday;
 			w.EtcFunction.x(dropDown);
 
 			//今日を選択した。
-			if (mun)
+			if (IsNewToday)
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
@@ -270,14 +270,14 @@ namespace EvviZo
 				U(day);
 				//日付選択
 			}
-			else if (muo)
+			else if (IsNewSetDay)
 			{
 				frm_selectday_va = new FormSelectConsultDay();
 				frm_selectday_va.Location = location;
 				frm_selectday_va.Show();
 			}
-			mun = false;
-			muo = false;
+			IsNewToday = false;
+			IsNewSetDay = false;
 		}
 
 		private void frm_selectday_va_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
@@ -306,7 +306,7 @@ namespace EvviZo
 		/// </summary>
 		private void UpdatePetVaccine(int vaccineType)
 		{
-			var sql = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.ypz() + Conversions.ToString(mta.w);
+			var sql = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.ypz() + Conversions.ToString(CurrentKarte.w);
 			sql = sql + g.kk.ajkc() + Conversions.ToString(vaccineType);
 			sql = sql + g.kk.abcc();
 			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
@@ -345,7 +345,7 @@ namespace EvviZo
 					updateSql = updateSql + g.kk.apfc() + Conversions.ToString(vaccineType);
 					updateSql = updateSql + g.kk.aful() + EscapeSqlText(vaccineText1) + g.kk.ydw();
 					updateSql = updateSql + g.kk.aarb() + DateAndTime.Now.ToString((string)g.kk.zfl()) + g.kk.ydw();
-					updateSql = updateSql + g.kk.ypz() + Conversions.ToString(mta.w) + g.kk.yqa();
+					updateSql = updateSql + g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + g.kk.yqa();
 
 					connection.Open();
 					command.CommandText = updateSql;
@@ -366,13 +366,13 @@ namespace EvviZo
 		{
 			DropDownSelectDataNonePvnt dropDown = (DropDownSelectDataNonePvnt)sender;
 			System.Drawing.Point location = dropDown.Location;
-			mun = dropDown.jxl;
-			muo = dropDown.jxm;
+			IsNewToday = dropDown.jxl;
+			IsNewSetDay = dropDown.jxm;
 			bool isListSelected = dropDown.jxn;
 			w.EtcFunction.x(dropDown);
 
 			//今日を選択した。
-			if (mun)
+			if (IsNewToday)
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
@@ -383,7 +383,7 @@ namespace EvviZo
 				U(day);
 				//日付選択
 			}
-			else if (muo)
+			else if (IsNewSetDay)
 			{
 				frm_selectday_va = new FormSelectConsultDay();
 				frm_selectday_va.Location = location;
@@ -393,12 +393,12 @@ namespace EvviZo
 			{
 				string vaccineName = w.ac.VAC_TYPE1_NAME;
 				string selectedDay = "";
-				var dialog = new DialogVaccineAddEdit(mta, vaccineName, selectedDay, new string[] { w.ac.VAC_TYPE1_NAME, w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
+				var dialog = new DialogVaccineAddEdit(CurrentKarte, vaccineName, selectedDay, new string[] { w.ac.VAC_TYPE1_NAME, w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
 				dialog.FormClosed += new System.Windows.Forms.FormClosedEventHandler(h);
 				dialog.ShowDialog(this);
 			}
-			mun = false;
-			muo = false;
+			IsNewToday = false;
+			IsNewSetDay = false;
 		}
 
 		private int GetVaccineCount(int petId)
@@ -483,13 +483,13 @@ namespace EvviZo
 
 		private void LoadFilariaHistory()
 		{
-			muu.Clear();
+			FilariaTable.Clear();
 			try
 			{
 				string sql = g.kk.ypv() + w.ac.TBL_FILARIA + g.kk.anmm() + w.ac.TBL_CONSULT_HISTORY + g.kk.aper();
-				sql = sql + g.kk.apes() + Conversions.ToString(mta.w) + g.kk.anmo();
+				sql = sql + g.kk.apes() + Conversions.ToString(CurrentKarte.w) + g.kk.anmo();
 				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
-				adapter.Fill(muu);
+				adapter.Fill(FilariaTable);
 			}
 			catch (Exception ex)
 			{
@@ -503,19 +503,19 @@ namespace EvviZo
 
 		private void frm_item_fila_FormClosing(object sender, System.Windows.Forms.FormClosingEventArgs e)
 		{
-			mun = frm_item_fila.is_new_today;
-			muo = frm_item_fila.is_new_setday;
+			IsNewToday = frm_item_fila.is_new_today;
+			IsNewSetDay = frm_item_fila.is_new_setday;
 		}
 
 		private void frm_item_fila_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
 		{
 			System.Drawing.Point location = frm_item_fila.Location;
-			mun = frm_item_fila.is_new_today;
-			muo = frm_item_fila.is_new_setday;
+			IsNewToday = frm_item_fila.is_new_today;
+			IsNewSetDay = frm_item_fila.is_new_setday;
 			frm_item_fila.Dispose();
 
 			//今日を選択した。
-			if (mun)
+			if (IsNewToday)
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
@@ -529,18 +529,18 @@ namespace EvviZo
 					return;
 				}
 
-				frm_fila_add = new DialogFilariaAddEdit(mta, day, false);
+				frm_fila_add = new DialogFilariaAddEdit(CurrentKarte, day, false);
 				frm_fila_add.ShowDialog();
 				//日付選択
 			}
-			else if (muo)
+			else if (IsNewSetDay)
 			{
 				frm_selectday_fi = new FormSelectConsultDay();
 				frm_selectday_fi.Location = location;
 				frm_selectday_fi.Show();
 			}
-			mun = false;
-			muo = false;
+			IsNewToday = false;
+			IsNewSetDay = false;
 		}
 
 		private void frm_selectday_fi_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
@@ -558,7 +558,7 @@ namespace EvviZo
 						return;
 					}
 
-					DialogFilariaAddEdit dialog = new DialogFilariaAddEdit(mta, selectedDay, false);
+					DialogFilariaAddEdit dialog = new DialogFilariaAddEdit(CurrentKarte, selectedDay, false);
 					dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(Q);
 					dialog.ShowDialog(this);
 				}
@@ -571,7 +571,7 @@ namespace EvviZo
 
 		private void UpdatePetFilaria()
 		{
-			string[] sqlParts = new string[] { (string)g.kk.ypv(), w.ac.TBL_FILARIA, (string)g.kk.ypz(), Conversions.ToString(mta.w), (string)g.kk.abcm() };
+			string[] sqlParts = new string[] { (string)g.kk.ypv(), w.ac.TBL_FILARIA, (string)g.kk.ypz(), Conversions.ToString(CurrentKarte.w), (string)g.kk.abcm() };
 			System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(sqlParts), w.ac.ConnectionString1);
 			System.Data.DataTable table = new System.Data.DataTable();
 			adapter.Fill(table);
@@ -605,7 +605,7 @@ namespace EvviZo
 					updateSql = updateSql + g.kk.apdu() + EscapeSqlText(filariaText2) + g.kk.ydw();
 					updateSql = updateSql + g.kk.apdv() + EscapeSqlText(filariaText1) + g.kk.ydw();
 					updateSql = updateSql + g.kk.aarb() + DateAndTime.Now.ToString((string)g.kk.zfl()) + g.kk.ydw();
-					updateSql = updateSql + g.kk.ypz() + Conversions.ToString(mta.w) + g.kk.yqa();
+					updateSql = updateSql + g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + g.kk.yqa();
 
 					connection.Open();
 					command.CommandText = updateSql;
@@ -628,11 +628,11 @@ namespace EvviZo
 			if (e.Row != 0)
 			{
 				//入力行か？
-				if (!(muu == null || muu.Rows.Count == 0))
+				if (!(FilariaTable == null || FilariaTable.Rows.Count == 0))
 				{
 					try
 					{
-						System.Data.DataRow row = muu.Rows[checked(e.Row - 1)];
+						System.Data.DataRow row = FilariaTable.Rows[checked(e.Row - 1)];
 						if (e.Col >= mux & e.Col <= checked(mux + 11))
 						{
 							if (Conversions.ToBoolean(row[g.kk.apds() + Conversions.ToString(checked(e.Col - mux + 1)) + g.kk.zrf()]))
@@ -657,13 +657,13 @@ namespace EvviZo
 		{
 			DropDownSelectDataNonePvnt dropDown = (DropDownSelectDataNonePvnt)sender;
 			System.Drawing.Point location = dropDown.Location;
-			mun = dropDown.jxl;
-			muo = dropDown.jxm;
+			IsNewToday = dropDown.jxl;
+			IsNewSetDay = dropDown.jxm;
 			bool isListSelected = dropDown.jxn;
 			dropDown.Dispose();
 
 			//今日を選択した。
-			if (mun)
+			if (IsNewToday)
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
@@ -671,12 +671,12 @@ namespace EvviZo
 				{
 					return;
 				}
-				DialogFilariaAddEdit dialog = new DialogFilariaAddEdit(mta, day, false);
+				DialogFilariaAddEdit dialog = new DialogFilariaAddEdit(CurrentKarte, day, false);
 				dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(Q);
 				dialog.ShowDialog(this);
 				//日付選択
 			}
-			else if (muo)
+			else if (IsNewSetDay)
 			{
 				frm_selectday_fi = new FormSelectConsultDay();
 				frm_selectday_fi.Location = location;
@@ -685,12 +685,12 @@ namespace EvviZo
 			else if (isListSelected)
 			{
 				string selectedDay = "";
-				DialogFilariaAddEdit listDialog = new DialogFilariaAddEdit(mta, selectedDay, true);
+				DialogFilariaAddEdit listDialog = new DialogFilariaAddEdit(CurrentKarte, selectedDay, true);
 				listDialog.FormClosed += new System.Windows.Forms.FormClosedEventHandler(G);
 				listDialog.ShowDialog(this);
 			}
-			mun = false;
-			muo = false;
+			IsNewToday = false;
+			IsNewSetDay = false;
 		}
 
 		private int GetFilariaCount(int petId)
@@ -752,13 +752,13 @@ namespace EvviZo
 
 		private void LoadNomiHistory()
 		{
-			mva.Clear();
+			NomiTable.Clear();
 			try
 			{
 				string sql = g.kk.ypv() + w.ac.TBL_NOMI + g.kk.anmj() + w.ac.TBL_CONSULT_HISTORY + g.kk.apdn();
-				sql = sql + g.kk.apdo() + Conversions.ToString(mta.w) + g.kk.anml();
+				sql = sql + g.kk.apdo() + Conversions.ToString(CurrentKarte.w) + g.kk.anml();
 				System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, w.ac.ConnectionString1);
-				adapter.Fill(mva);
+				adapter.Fill(NomiTable);
 			}
 			catch (Exception ex)
 			{

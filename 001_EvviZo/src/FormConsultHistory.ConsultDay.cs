@@ -23,9 +23,9 @@ namespace EvviZo
 		private void ShowConsultDay(string date)
 		{
 			ekarteConsultDateLabel.Text = date;
-			if (mta != null)
+			if (CurrentKarte != null)
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -66,19 +66,19 @@ namespace EvviZo
 					c(command);
 					gq(command);
 					F(command);
-					mup.Clear();
-					muu.Clear();
-					mva.Clear();
-					mvc.Clear();
+					VaccineTable.Clear();
+					FilariaTable.Clear();
+					NomiTable.Clear();
+					KyokenTable.Clear();
 					b(command);
 					Q(command);
 					__n7902699be42c8a8e46fbbb45(command);
 					W(command);
 				}
-				FillListGrid(fkGrid, mvi);
-				FillListGrid(nkGrid, mvk);
-				FillListGrid(nyGrid, mvm);
-				FillListGrid(bkGrid, mvq);
+				FillListGrid(fkGrid, FilaExamTable);
+				FillListGrid(nkGrid, NekoExamTable);
+				FillListGrid(nyGrid, NyoExamTable);
+				FillListGrid(bkGrid, BenExamTable);
 				wtn();
 				StringBuilder karte = new StringBuilder();
 				foreach (int historyId in shown)
@@ -201,7 +201,7 @@ namespace EvviZo
 				{
 					MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				}
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -216,13 +216,13 @@ namespace EvviZo
 		private void ShowSpecList()
 		{
 			ekarteSpecSelectComboBox.Enabled = ekarteSpecSelectDateRadio.Checked;
-			if (mta == null)
+			if (CurrentKarte == null)
 			{
 				return;
 			}
-			LoadSpecData(mta.w);
+			LoadSpecData(CurrentKarte.w);
 			ekarteSpecSelectComboBox.Items.Clear();
-			foreach (DataRow row in nab.Rows)
+			foreach (DataRow row in SpecTable.Rows)
 			{
 				ekarteSpecSelectComboBox.Items.Add(Conversions.ToString(row[(string)global::g.kk.yhl()]));
 			}

@@ -17,7 +17,7 @@ namespace EvviZo
     {
         private string RenderSingleConsult(int consultId, bool expanded)
         {
-            DataRow[] rows = ConsultItemTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId));
+            DataRow[] rows = SoapTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId));
             string result;
             if (rows.Length == 0)
             {
@@ -50,7 +50,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.wq(ref s, BlockMarkerA, num);
+                    this.wq(ref s, SoapKind, num);
                 }
 
                 string str = "";
@@ -506,7 +506,7 @@ namespace EvviZo
 
         private string RenderDetailConsult(int consultId, bool expanded)
         {
-            DataRow[] array = ConsultDetailTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId));
+            DataRow[] array = CommentTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId));
             string result;
             if (array.Length == 0)
             {
@@ -539,7 +539,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    this.wq(ref s, BlockMarkerB, num);
+                    this.wq(ref s, CommentKind, num);
                 }
                 string text = "";
                 string text2 = "";
@@ -589,7 +589,7 @@ namespace EvviZo
 
         private string RenderAttachmentConsult(int consultId, bool expanded)
         {
-            DataRow[] array = ConsultAttachmentTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId));
+            DataRow[] array = EtcExamTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId));
             string result;
             if (array.Length == 0)
             {
@@ -634,7 +634,7 @@ namespace EvviZo
         private string RenderNoteConsult(int consultId, bool expanded)
         {
             string prev = "";
-            DataRow[] array = ConsultNoteTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId), (string)ResourceStrings.anrh());
+            DataRow[] array = TreatTable.Select((string)ResourceStrings.amzx() + Conversions.ToString(consultId), (string)ResourceStrings.anrh());
             string result;
             if (array.Length == 0)
             {

@@ -110,7 +110,7 @@ namespace EvviZo
 
 		private void DateTextBox_Enter(object sender, System.EventArgs e)
 		{
-			mwu = ((System.Windows.Forms.TextBox)sender).Text;
+			DateTextOnEnter = ((System.Windows.Forms.TextBox)sender).Text;
 		}
 
 		private void DateTextBox_Leave(object sender, System.EventArgs e)
@@ -160,9 +160,9 @@ namespace EvviZo
 				System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 													 System.Windows.Forms.MessageBoxButtons.OK,
 													 System.Windows.Forms.MessageBoxIcon.Exclamation);
-				if (!mwu.Equals(""))
+				if (!DateTextOnEnter.Equals(""))
 				{
-					textBox.Text = mwu;
+					textBox.Text = DateTextOnEnter;
 				}
 			}
 			else
@@ -200,9 +200,9 @@ namespace EvviZo
 								System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 																	 System.Windows.Forms.MessageBoxButtons.OK,
 																	 System.Windows.Forms.MessageBoxIcon.Exclamation);
-								if (!mwu.Equals(""))
+								if (!DateTextOnEnter.Equals(""))
 								{
-									textBox.Text = mwu;
+									textBox.Text = DateTextOnEnter;
 								}
 							}
 						}
@@ -237,9 +237,9 @@ namespace EvviZo
 								System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 																	 System.Windows.Forms.MessageBoxButtons.OK,
 																	 System.Windows.Forms.MessageBoxIcon.Exclamation);
-								if (!mwu.Equals(""))
+								if (!DateTextOnEnter.Equals(""))
 								{
-									textBox.Text = mwu;
+									textBox.Text = DateTextOnEnter;
 								}
 							}
 						}
@@ -279,9 +279,9 @@ namespace EvviZo
 								System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 																	 System.Windows.Forms.MessageBoxButtons.OK,
 																	 System.Windows.Forms.MessageBoxIcon.Exclamation);
-								if (!mwu.Equals(""))
+								if (!DateTextOnEnter.Equals(""))
 								{
-									textBox.Text = mwu;
+									textBox.Text = DateTextOnEnter;
 								}
 							}
 						}
@@ -315,9 +315,9 @@ namespace EvviZo
 								System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 																	 System.Windows.Forms.MessageBoxButtons.OK,
 																	 System.Windows.Forms.MessageBoxIcon.Exclamation);
-								if (!mwu.Equals(""))
+								if (!DateTextOnEnter.Equals(""))
 								{
-									textBox.Text = mwu;
+									textBox.Text = DateTextOnEnter;
 								}
 							}
 						}
@@ -348,9 +348,9 @@ namespace EvviZo
 						System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 															 System.Windows.Forms.MessageBoxButtons.OK,
 															 System.Windows.Forms.MessageBoxIcon.Exclamation);
-						if (!mwu.Equals(""))
+						if (!DateTextOnEnter.Equals(""))
 						{
-							textBox.Text = mwu;
+							textBox.Text = DateTextOnEnter;
 						}
 					}
 				}
@@ -379,9 +379,9 @@ namespace EvviZo
 																 (string)Str.yxp(),
 																 System.Windows.Forms.MessageBoxButtons.OK,
 																 System.Windows.Forms.MessageBoxIcon.Exclamation);
-							if (!mwu.Equals(""))
+							if (!DateTextOnEnter.Equals(""))
 							{
-								textBox.Text = mwu;
+								textBox.Text = DateTextOnEnter;
 							}
 						}
 					}
@@ -396,9 +396,9 @@ namespace EvviZo
 						System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 															 System.Windows.Forms.MessageBoxButtons.OK,
 															 System.Windows.Forms.MessageBoxIcon.Exclamation);
-						if (!mwu.Equals(""))
+						if (!DateTextOnEnter.Equals(""))
 						{
-							textBox.Text = mwu;
+							textBox.Text = DateTextOnEnter;
 						}
 					}
 				}
@@ -412,9 +412,9 @@ namespace EvviZo
 					System.Windows.Forms.MessageBox.Show(string.Join("", message), (string)Str.yxp(),
 														 System.Windows.Forms.MessageBoxButtons.OK,
 														 System.Windows.Forms.MessageBoxIcon.Exclamation);
-					if (!mwu.Equals(""))
+					if (!DateTextOnEnter.Equals(""))
 					{
-						textBox.Text = mwu;
+						textBox.Text = DateTextOnEnter;
 					}
 				}
 			}
@@ -503,7 +503,7 @@ namespace EvviZo
 
 		private void ItemPanel_Paint(object sender, System.Windows.Forms.PaintEventArgs e)
 		{
-			foreach (w.OverlayItem item in mww)
+			foreach (w.OverlayItem item in OverlayItems)
 			{
 				item.wv();
 			}
@@ -512,7 +512,7 @@ namespace EvviZo
 
 		private void RefreshItems()
 		{
-			foreach (w.OverlayItem item in mww)
+			foreach (w.OverlayItem item in OverlayItems)
 			{
 				item.bH();
 			}
@@ -521,30 +521,30 @@ namespace EvviZo
 		private void SetReportHeader(ref C1.C1Report.C1Report report, bool showPhoto, bool showSubName, bool withSuffix, string extraText)
 		{
 			string statusText = "";
-			if (mta.aat == 1 | mta.aat == 3)
+			if (CurrentKarte.aat == 1 | CurrentKarte.aat == 3)
 			{
 				statusText = (string)Str.aorz();
 			}
-			else if (mta.aat == 2 | mta.aat == 4)
+			else if (CurrentKarte.aat == 2 | CurrentKarte.aat == 4)
 			{
 				statusText = (string)Str.aosa();
 			}
 
 			C1.C1Report.FieldCollection fields = report.Fields;
-			fields[(string)Str.aosb()].Text = (string)Str.afry() + mta.aao;
-			fields[(string)Str.alop()].Value = msz.x + (string)Str.xtr() + msz.mh + (string)Str.ahbf();
-			string ownerText = msz.b + (string)Str.xtr() + msz.Q;
+			fields[(string)Str.aosb()].Text = (string)Str.afry() + CurrentKarte.aao;
+			fields[(string)Str.alop()].Value = CurrentCustomer.x + (string)Str.xtr() + CurrentCustomer.mh + (string)Str.ahbf();
+			string ownerText = CurrentCustomer.b + (string)Str.xtr() + CurrentCustomer.Q;
 			fields[(string)Str.ahbk()].Value = ownerText;
 
 			string heading = "";
-			if (!string.IsNullOrEmpty(mta.c))
+			if (!string.IsNullOrEmpty(CurrentKarte.c))
 			{
-				heading = mta.c + (withSuffix ? (string)Str.ahbg() : "");
+				heading = CurrentKarte.c + (withSuffix ? (string)Str.ahbg() : "");
 			}
 
-			if (showSubName && !string.IsNullOrEmpty(mta.K))
+			if (showSubName && !string.IsNullOrEmpty(CurrentKarte.K))
 			{
-				heading = heading + (string)Str.ancg() + mta.K + (string)Str.ycw();
+				heading = heading + (string)Str.ancg() + CurrentKarte.K + (string)Str.ycw();
 			}
 
 			if (statusText != "")
@@ -561,14 +561,14 @@ namespace EvviZo
 
 			fields[(string)Str.ampf()].Value = "";
 			fields[(string)Str.aoil()].Value = "";
-			fields[(string)Str.aosd()].Value = mta.Q;
-			fields[(string)Str.anbh()].Value = mta.aau;
+			fields[(string)Str.aosd()].Value = CurrentKarte.Q;
+			fields[(string)Str.anbh()].Value = CurrentKarte.aau;
 
 			if (showPhoto)
 			{
-				if (mta.abe.Count > 0)
+				if (CurrentKarte.abe.Count > 0)
 				{
-					w.FaceImage lastImage = mta.abe[mta.abe.Count - 1];
+					w.FaceImage lastImage = CurrentKarte.abe[CurrentKarte.abe.Count - 1];
 					if (System.IO.File.Exists(w.ac.PATH_DATA_IMAGE_DIR + (string)Str.aaqs() + Conversions.ToString(lastImage.a) +
 											  (string)Str.aaqr()))
 					{

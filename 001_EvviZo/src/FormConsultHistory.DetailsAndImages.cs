@@ -36,8 +36,8 @@ namespace EvviZo
             }
 
             // フィラリアデータ取得
-            DialogFilariaAddEdit frm1 = new DialogFilariaAddEdit(mta, p_target, false);
-            // Q runs when the dialog starts closing, reloading the visit's filaria rows into muu
+            DialogFilariaAddEdit frm1 = new DialogFilariaAddEdit(CurrentKarte, p_target, false);
+            // Q runs when the dialog starts closing, reloading the visit's filaria rows into FilariaTable
             // before control returns here.
             frm1.FormClosing += new FormClosingEventHandler(Q);
             frm1.ShowDialog(this);
@@ -45,7 +45,7 @@ namespace EvviZo
             // cancelled dialog leaves it as it was.
             if (frm1.m_is_registered)
             {
-                F(mta.w, p_target);
+                F(CurrentKarte.w, p_target);
             }
         }
 
@@ -68,13 +68,13 @@ namespace EvviZo
             }
 
             // ノミデータ取得
-            DialogNomiAddEdit frm1 = new DialogNomiAddEdit(mta, p_target, false);
-            // The closing handler reloads the flea rows into mva for the current visit.
+            DialogNomiAddEdit frm1 = new DialogNomiAddEdit(CurrentKarte, p_target, false);
+            // The closing handler reloads the flea rows into NomiTable for the current visit.
             frm1.FormClosing += new FormClosingEventHandler(__n7902699be42c8a8e46fbbb45);
             frm1.ShowDialog(this);
             if (frm1.is_registered)
             {
-                F(mta.w, p_target);
+                F(CurrentKarte.w, p_target);
             }
         }
 
@@ -87,7 +87,7 @@ namespace EvviZo
             {
                 System.Windows.Forms.MessageBox.Show((string)g.kk.anms(), (string)g.kk.anmt(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information);
                 // 再取得
-                F(mta.w, p_target);
+                F(CurrentKarte.w, p_target);
             }
             else
             {
@@ -99,15 +99,15 @@ namespace EvviZo
                 }
 
                 // 去勢・避妊データ取得
-                DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(mta.w, p_target);
-                // W reloads the neutering rows into mvc as the dialog closes.
+                DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(CurrentKarte.w, p_target);
+                // W reloads the rabies rows into KyokenTable as the dialog closes.
                 frm2.FormClosing += new FormClosingEventHandler(W);
                 frm2.ShowDialog(this);
                 // exb is the dialog's flag that something was saved; only then is the target
                 // reloaded.
                 if (frm2.exb)
                 {
-                    F(mta.w, p_target);
+                    F(CurrentKarte.w, p_target);
                 }
             }
         }
@@ -117,12 +117,12 @@ namespace EvviZo
         {
             try
             {
-                // The visit id is spliced into the SQL text, so mta.w must hold the current visit
+                // The visit id is spliced into the SQL text, so CurrentKarte.w must hold the current visit
                 // before this runs.
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.anmp() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmq() + Conversions.ToString(mta.w) + g.kk.anmr();
-                // Load merges the reader's rows into mup; rows already in the table stay unless it
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.anmp() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmq() + Conversions.ToString(CurrentKarte.w) + g.kk.anmr();
+                // Load merges the reader's rows into VaccineTable; rows already in the table stay unless it
                 // was cleared beforehand.
-                mup.Load(sqlCommand_0.ExecuteReader());
+                VaccineTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -139,8 +139,8 @@ namespace EvviZo
         {
             try
             {
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_FILARIA + g.kk.anmm() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmn() + Conversions.ToString(mta.w) + g.kk.anmo();
-                muu.Load(sqlCommand_0.ExecuteReader());
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_FILARIA + g.kk.anmm() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmn() + Conversions.ToString(CurrentKarte.w) + g.kk.anmo();
+                FilariaTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -155,8 +155,8 @@ namespace EvviZo
         {
             try
             {
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_NOMI + g.kk.anmj() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmk() + Conversions.ToString(mta.w) + g.kk.anml();
-                mva.Load(sqlCommand_0.ExecuteReader());
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_NOMI + g.kk.anmj() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmk() + Conversions.ToString(CurrentKarte.w) + g.kk.anml();
+                NomiTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -171,8 +171,8 @@ namespace EvviZo
         {
             try
             {
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_KYOKEN + g.kk.anmg() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmh() + Conversions.ToString(mta.w) + g.kk.anmi();
-                mvc.Load(sqlCommand_0.ExecuteReader());
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_KYOKEN + g.kk.anmg() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmh() + Conversions.ToString(CurrentKarte.w) + g.kk.anmi();
+                KyokenTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -500,14 +500,14 @@ namespace EvviZo
 
                 // Clone copies only the schema; rows are then imported in the sort order given by
                 // ahbi.
-                myp = dt_trn.Clone();
+                TreatTable = dt_trn.Clone();
 
                 // 処理中の更新されているかもしれない分を来院番号に合致させて抽出 
                 DataRow[] drs_trn1 = dt_trn.Select(null, (string)g.kk.ahbi());
                 for (int i = 0; i < drs_trn1.Length; i++)
                 {
                     DataRow dr = drs_trn1[i];
-                    myp.ImportRow(dr);
+                    TreatTable.ImportRow(dr);
                 }
 
             }
@@ -524,11 +524,11 @@ namespace EvviZo
         {
             // CompareString with false compares case-sensitively; a target matching neither value
             // does nothing.
-            if (Operators.CompareString(p_target, mxj, false) == 0)
+            if (Operators.CompareString(p_target, EditLink, false) == 0)
             {
                 __n66e23d5fd298f615e9c790ab(p_row);
             }
-            else if (Operators.CompareString(p_target, mxl, false) == 0)
+            else if (Operators.CompareString(p_target, DeleteLink, false) == 0)
             {
                 __n46962826b2e1c7df519fc55d(p_row);
             }
@@ -570,14 +570,14 @@ namespace EvviZo
                 DataTable dt_trn = new DataTable();
                 dt_trn.Load(sqlCommand_0.ExecuteReader());
 
-                myn = dt_trn.Clone();
+                AnnotationTable = dt_trn.Clone();
 
                 // 処理中の更新されているかもしれない分を来院番号に合致させて抽出 
                 DataRow[] drs_trn1 = dt_trn.Select(null, (string)g.kk.ahbi());
                 for (int i = 0; i < drs_trn1.Length; i++)
                 {
                     DataRow dr = drs_trn1[i];
-                    myn.ImportRow(dr);
+                    AnnotationTable.ImportRow(dr);
                 }
 
             }
@@ -592,11 +592,11 @@ namespace EvviZo
         // フォーマット指定で開く
         private void S(string p_target, int p_row)
         {
-            if (Operators.CompareString(p_target, mxj, false) == 0)
+            if (Operators.CompareString(p_target, EditLink, false) == 0)
             {
                 __n8c1f1046219ddd216a023f79(p_row);
             }
-            else if (Operators.CompareString(p_target, mxi, false) == 0)
+            else if (Operators.CompareString(p_target, CertificateLink, false) == 0)
             {
                 nao(p_row);
             }
@@ -618,24 +618,24 @@ namespace EvviZo
             }
 
             // データテーブルから取得
-            DataRow[] drs = myn.Select(g.kk.anlv() + Conversions.ToString(p_row));
+            DataRow[] drs = AnnotationTable.Select(g.kk.anlv() + Conversions.ToString(p_row));
             // When no row matches p_row the method does nothing.
             if (drs.Length > 0)
             {
                 int profileid = Conversions.ToInteger(drs[0][(string)g.kk.ahax()]);
 
-                DataRow[] rowimage = myn.Select(g.kk.amzx() + Conversions.ToString(profileid));
+                DataRow[] rowimage = AnnotationTable.Select(g.kk.amzx() + Conversions.ToString(profileid));
 
                 string printEkartekind = "";
-                if (myl.Select(g.kk.amzx() + Conversions.ToString(profileid)).Length > 0)
+                if (SoapTable.Select(g.kk.amzx() + Conversions.ToString(profileid)).Length > 0)
                 {
-                    // The print kind stays empty when myl has no row for this profile.
-                    printEkartekind = Conversions.ToString(myl.Select(g.kk.amzx() + Conversions.ToString(profileid))[0][(string)g.kk.anlw()]);
+                    // The print kind stays empty when SoapTable has no row for this profile.
+                    printEkartekind = Conversions.ToString(SoapTable.Select(g.kk.amzx() + Conversions.ToString(profileid))[0][(string)g.kk.anlw()]);
                 }
 
                 // パス取得
                 string selectdirectory = wrn();
-                FormPrintSettingEkarte frm = new FormPrintSettingEkarte(msz, mta, rowimage, printEkartekind, selectdirectory);
+                FormPrintSettingEkarte frm = new FormPrintSettingEkarte(CurrentCustomer, CurrentKarte, rowimage, printEkartekind, selectdirectory);
                 if (frm.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
                 {
                 }
@@ -655,7 +655,7 @@ namespace EvviZo
                 {
                     // An id of -1 means a new entry; the next id is taken from the open history
                     // form.
-                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.a(mta.w, val2);
+                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.a(CurrentKarte.w, val2);
                 }
 
                 // 同じ来院の場合を想定して既存があるか確認する
@@ -700,7 +700,7 @@ namespace EvviZo
                         sql.Append(g.kk.anlg());
                         sql.Append(g.kk.anlh());
                         sql.Append(g.kk.zfh());
-                        sql.Append(mta.w);
+                        sql.Append(CurrentKarte.w);
                         sql.Append(g.kk.ypo() + Conversions.ToString(val1));
                         // Single quotes are doubled because these values are embedded as SQL
                         // string literals.

@@ -650,21 +650,21 @@ namespace EvviZo
 
 		static FormConsultHistory()
 		{
-			FormConsultHistory.msr = 750;
-			FormConsultHistory.mss = 120;
-			FormConsultHistory.mst = 500;
-			FormConsultHistory.msu = 80;
-			FormConsultHistory.msv = (string)global::g.kk.apnf();
-			FormConsultHistory.msw = (string)global::g.kk.apng();
-			FormConsultHistory.msx = (string)global::g.kk.apnh();
-			FormConsultHistory.msy = (string)global::g.kk.apni();
-			FormConsultHistory.muf = 11;
+			FormConsultHistory.LargeBarWidth = 750;
+			FormConsultHistory.LargeBarHeight = 120;
+			FormConsultHistory.SmallBarWidth = 500;
+			FormConsultHistory.SmallBarHeight = 80;
+			FormConsultHistory.CriteriaBelowStyle = (string)global::g.kk.apnf();
+			FormConsultHistory.CriteriaAboveStyle = (string)global::g.kk.apng();
+			FormConsultHistory.NumberedCriteriaBelowStyle = (string)global::g.kk.apnh();
+			FormConsultHistory.NumberedCriteriaAboveStyle = (string)global::g.kk.apni();
+			FormConsultHistory.WM_SETREDRAW = 11;
 			FormConsultHistory.mul = 12;
 			FormConsultHistory.mur = 1;
 			FormConsultHistory.muw = 5;
 			FormConsultHistory.mux = 6;
-			FormConsultHistory.mve = 4;
-			FormConsultHistory.mvf = 5;
+			FormConsultHistory.DeleteColumn = 4;
+			FormConsultHistory.EditColumn = 5;
 			FormConsultHistory.mvs = 2;
 			FormConsultHistory.mvt = 3;
 			FormConsultHistory.mvu = 4;
@@ -672,8 +672,8 @@ namespace EvviZo
 			FormConsultHistory.mvw = 7;
 			FormConsultHistory.mvx = 1;
 			FormConsultHistory.mvy = 17;
-			FormConsultHistory.mwx = 225;
-			FormConsultHistory.naa = (string)global::g.kk.zkq();
+			FormConsultHistory.LineHeight = 225;
+			FormConsultHistory.NonZeroCountStyle = (string)global::g.kk.zkq();
 		}
 
 		private DialogVaccineAddEdit frm_vac_add
@@ -947,26 +947,26 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			add
 			{
-				FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.mue;
+				FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.FormHidingEvent;
 				FormConsultHistory.FormHidingEventHandler formHidingEventHandler2;
 				do
 				{
 					formHidingEventHandler2 = formHidingEventHandler;
 					FormConsultHistory.FormHidingEventHandler value2 = (FormConsultHistory.FormHidingEventHandler)Delegate.Combine(formHidingEventHandler2, value);
-					formHidingEventHandler = Interlocked.CompareExchange<FormConsultHistory.FormHidingEventHandler>(ref this.mue, value2, formHidingEventHandler2);
+					formHidingEventHandler = Interlocked.CompareExchange<FormConsultHistory.FormHidingEventHandler>(ref this.FormHidingEvent, value2, formHidingEventHandler2);
 				}
 				while (formHidingEventHandler != formHidingEventHandler2);
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.mue;
+				FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.FormHidingEvent;
 				FormConsultHistory.FormHidingEventHandler formHidingEventHandler2;
 				do
 				{
 					formHidingEventHandler2 = formHidingEventHandler;
 					FormConsultHistory.FormHidingEventHandler value2 = (FormConsultHistory.FormHidingEventHandler)Delegate.Remove(formHidingEventHandler2, value);
-					formHidingEventHandler = Interlocked.CompareExchange<FormConsultHistory.FormHidingEventHandler>(ref this.mue, value2, formHidingEventHandler2);
+					formHidingEventHandler = Interlocked.CompareExchange<FormConsultHistory.FormHidingEventHandler>(ref this.FormHidingEvent, value2, formHidingEventHandler2);
 				}
 				while (formHidingEventHandler != formHidingEventHandler2);
 			}
@@ -974,7 +974,7 @@ namespace EvviZo
 
 		private void zR(object sender, EventArgs e)
 		{
-			FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.mue;
+			FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.FormHidingEvent;
 			bool flag = formHidingEventHandler != null;
 			if (flag)
 			{
@@ -1007,7 +1007,7 @@ namespace EvviZo
 			{
 				SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(new string[]
 				{
-					(string)global::g.kk.apmk() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.amzw() + (targetDate ?? string.Empty).Replace("'", "''") + (string)global::g.kk.ydw()
+					(string)global::g.kk.apmk() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(this.CurrentKarte.w) + (string)global::g.kk.amzw() + (targetDate ?? string.Empty).Replace("'", "''") + (string)global::g.kk.ydw()
 				}[0], global::w.ac.ConnectionString1);
 				DataTable dataTable = new DataTable();
 				sqlDataAdapter.Fill(dataTable);
@@ -1043,7 +1043,7 @@ namespace EvviZo
 			{
 				SqlDataAdapter sqlDataAdapter = new SqlDataAdapter(new string[]
 				{
-					(string)global::g.kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.amzw() + (targetDate ?? string.Empty).Replace("'", "''") + (string)global::g.kk.ydw()
+					(string)global::g.kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(this.CurrentKarte.w) + (string)global::g.kk.amzw() + (targetDate ?? string.Empty).Replace("'", "''") + (string)global::g.kk.ydw()
 				}[0], global::w.ac.ConnectionString1);
 				try
 				{

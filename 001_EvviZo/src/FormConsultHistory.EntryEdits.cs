@@ -11,11 +11,11 @@ namespace EvviZo
 			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
-				frm_vital_edit = new EvviZo.DialogVitalAddEdit(mtc);
+				frm_vital_edit = new EvviZo.DialogVitalAddEdit(VitalData);
 				bool flag2 = frm_vital_edit.ShowDialog() == DialogVitalAddEdit.Result.Edited;
 				if (flag2)
 				{
-					mtc = frm_vital_edit.ds_vtl;
+					VitalData = frm_vital_edit.ds_vtl;
 					System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
@@ -23,7 +23,7 @@ namespace EvviZo
 						System.Data.SqlClient.SqlCommand cmd = cn.CreateCommand();
 						try
 						{
-							cmd.CommandText = Consult_History_Update_Sentence(mtc);
+							cmd.CommandText = Consult_History_Update_Sentence(VitalData);
 							cmd.ExecuteNonQuery();
 						}
 						catch (System.Exception ex)
@@ -42,7 +42,7 @@ namespace EvviZo
 					{
 						if (cn != null) ((System.IDisposable) cn).Dispose();
 					}
-					this.a(mtc);
+					this.a(VitalData);
 					wsh();
 				}
 			}
@@ -63,9 +63,9 @@ namespace EvviZo
 			stringBuilder.Append(Conversions.ToString(kk.amza()));
 			stringBuilder.Append(Conversions.ToString(kk.amzb()));
 			stringBuilder.Append(Conversions.ToString(kk.zfh()));
-			stringBuilder.Append(mta.w);
+			stringBuilder.Append(CurrentKarte.w);
 			stringBuilder.Append(
-					string.Concat((string) kk.zfi(), mta.aao, (string) kk.ydw()));
+					string.Concat((string) kk.zfi(), CurrentKarte.aao, (string) kk.ydw()));
 			stringBuilder.Append(string.Concat((string) kk.zfi(), cl1.date,
 					(string) kk.ydw()));
 			stringBuilder.Append(Conversions.ToString(kk.ypo()));
@@ -151,7 +151,7 @@ namespace EvviZo
 				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter =
 						new System.Data.SqlClient.SqlDataAdapter(
 								kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + kk.ypz()
-								+ Conversions.ToString(mta.w) + kk.amzw() + this_date + kk.ydw(),
+								+ Conversions.ToString(CurrentKarte.w) + kk.amzw() + this_date + kk.ydw(),
 								global::w.ac.ConnectionString1);
 				try
 				{
@@ -260,11 +260,11 @@ namespace EvviZo
 							false) == 0;
 					if (flag2)
 					{
-						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, dataRow, true);
+						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(CurrentKarte, dataRow, true);
 					}
 					else
 					{
-						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, dataRow,
+						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(CurrentKarte, dataRow,
 								false);
 					}
 
@@ -341,7 +341,7 @@ namespace EvviZo
 				if (flag)
 				{
 					System.Data.DataRow dataRow = dataTable.Rows[0];
-					frm_fila_edit = new EvviZo.DialogFilariaAddEdit(mta, dataRow, false);
+					frm_fila_edit = new EvviZo.DialogFilariaAddEdit(CurrentKarte, dataRow, false);
 					frm_fila_edit.ShowDialog(this);
 				}
 			}
@@ -426,7 +426,7 @@ namespace EvviZo
 				string fascd = wqv();
 				string @string = Conversions.ToString(dataRow[(string) kk.ajjb()]);
 				string string2 = Conversions.ToString(dataRow[(string) kk.abct()]);
-				frm_nomi_edit = new EvviZo.DialogNomiAddEdit(mta, dataRow, false);
+				frm_nomi_edit = new EvviZo.DialogNomiAddEdit(CurrentKarte, dataRow, false);
 				frm_nomi_edit.ShowDialog(this);
 			}
 			catch (System.Exception ex)
@@ -511,7 +511,7 @@ namespace EvviZo
 					if (sqlDataAdapter != null) ((System.IDisposable) sqlDataAdapter).Dispose();
 				}
 				System.Data.DataRow dataRow = dataTable.Rows[0];
-				frm_kyoken_edit = new DialogKyokenAddEdit(mta, dataRow);
+				frm_kyoken_edit = new DialogKyokenAddEdit(CurrentKarte, dataRow);
 				frm_kyoken_edit.ShowDialog(this);
 			}
 			catch (System.Exception ex)
@@ -731,7 +731,7 @@ namespace EvviZo
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int kensa_id = Conversions.ToInteger(control.Tag);
 				string par_cd = wqv();
-				frm_kensa_addedit = new EvviZo.DialogKensaAddEdit(par_cd, mta,
+				frm_kensa_addedit = new EvviZo.DialogKensaAddEdit(par_cd, CurrentKarte,
 						kensa_id);
 				frm_kensa_addedit.ShowDialog(this);
 				bool is_edited = frm_kensa_addedit.is_edited;

@@ -168,7 +168,7 @@ namespace EvviZo
 			remarks = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.alzq()])) ? "" : Conversions.ToString(row[(string)g.kk.alzq()]));
 			template = template.Replace((string)g.kk.aoek(), items);
 			template = template.Replace((string)g.kk.aoel(), remarks);
-			this.a(ref template, this.mxp, examId);
+			this.a(ref template, this.FilaExamKind, examId);
 			return template;
 		}
 
@@ -199,7 +199,7 @@ namespace EvviZo
 			template = template.Replace((string)g.kk.aoeb(), (string)g.kk.aoec() + firstValue);
 			template = template.Replace((string)g.kk.anvq(), (string)g.kk.aoed() + secondValue);
 			template = template.Replace((string)g.kk.aoee(), (string)g.kk.aoef() + thirdValue);
-			this.a(ref template, this.mxp, examId);
+			this.a(ref template, this.FilaExamKind, examId);
 			return template;
 		}
 
@@ -210,19 +210,19 @@ namespace EvviZo
 		/// </summary>
 		private void wva(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
 				wa(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
 				ww(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
 				w9(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
 				wx(examId);
 			}
@@ -335,7 +335,7 @@ namespace EvviZo
 					template = template.Replace((string)g.kk.anvq(), (string)g.kk.anvr() + secondValue);
 				}
 				template = template.Replace((string)g.kk.anvs(), thirdValue);
-				this.a(ref template, this.mxq, examId);
+				this.a(ref template, this.NekoExamKind, examId);
 				result = template;
 			}
 			return result;
@@ -343,19 +343,19 @@ namespace EvviZo
 
 		private void wvd(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
 				wc(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
 				wg(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
 				wF(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
 				wb(examId);
 			}
@@ -367,11 +367,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			this.mvl = examId;
+			this.NekoExamId = examId;
 			wqi();
 			// The lookup reads the cached table filled by wqi(), so wqi() must run first. The
 			// dialog opens only when a row matches the id.
-			DataRow[] rows = this.mvk.Select((string)g.kk.anql() + Conversions.ToString(this.mvl));
+			DataRow[] rows = this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(this.NekoExamId));
 			if (rows.Length > 0)
 			{
 				string printType = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(rows[0][(string)g.kk.aher()])) ? "" : Conversions.ToString(rows[0][(string)g.kk.aher()]));
@@ -401,7 +401,7 @@ namespace EvviZo
 			wqi();
 			// [0] throws if no row matches. This relies on the preceding a(...) check and wqi()
 			// reload having confirmed that the record exists.
-			this.W(this.mvk.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
+			this.W(this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
 		}
 
 		private void wb(int examId)
@@ -449,27 +449,27 @@ namespace EvviZo
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// mxr selects the first table branch in wq(int, string, string).
-				builder.Append(this.wq(examId, this.mxr, template));
+				// NyoExamKind selects the first table branch in wq(int, string, string).
+				builder.Append(this.wq(examId, this.NyoExamKind, template));
 			}
 			return builder.ToString();
 		}
 
 		private void wvg(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
 				wQ(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
 				w7(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
 				wW(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
 				wh(examId);
 			}
@@ -550,27 +550,27 @@ namespace EvviZo
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// mxs selects the second table branch in wq(int, string, string).
-				builder.Append(this.wq(examId, this.mxs, template));
+				// BenExamKind selects the second table branch in wq(int, string, string).
+				builder.Append(this.wq(examId, this.BenExamKind, template));
 			}
 			return builder.ToString();
 		}
 
 		private void wvi(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
 				we(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
 				w8(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
 				wv(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
 				wG(examId);
 			}
@@ -628,8 +628,8 @@ namespace EvviZo
 
 		/// <summary>
 		/// Fills one certificate block for a single exam from a shared template. The kind decides
-		/// which table is read and which title and judgement are used. A kind matching neither mxr
-		/// nor mxs reads no record and gets a fixed title and judgement. Strings are immutable, so
+		/// which table is read and which title and judgement are used. A kind matching neither NyoExamKind
+		/// nor BenExamKind reads no record and gets a fixed title and judgement. Strings are immutable, so
 		/// the caller's template is left unchanged and can be reused for every id.
 		/// </summary>
 		private string wq(int examId, string kind, string template)
@@ -638,7 +638,7 @@ namespace EvviZo
 			string title = "";
 			string judgement = "";
 			string[] query;
-			if (Operators.CompareString(kind, this.mxr, false) == 0)
+			if (Operators.CompareString(kind, this.NyoExamKind, false) == 0)
 			{
 				title = (string)g.kk.amlz();
 				query = new string[5]
@@ -687,7 +687,7 @@ namespace EvviZo
 					judgement = "";
 				}
 			}
-			else if (Operators.CompareString(kind, this.mxs, false) == 0)
+			else if (Operators.CompareString(kind, this.BenExamKind, false) == 0)
 			{
 				title = (string)g.kk.amlv();
 				query = new string[5]

@@ -55,7 +55,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_FILARIA + (string)g.kk.ypz() + Conversions.ToString(mta.w) + (string)g.kk.aopz() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
+				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_FILARIA + (string)g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.aopz() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
 				try
 				{
 					connection.Open();
@@ -133,7 +133,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_NOMI + (string)g.kk.ypz() + Conversions.ToString(mta.w) + (string)g.kk.aopx() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
+				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_NOMI + (string)g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.aopx() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
 				try
 				{
 					connection.Open();
@@ -211,7 +211,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_KYOKEN + (string)g.kk.ypz() + Conversions.ToString(mta.w) + (string)g.kk.aopv() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
+				var command = new System.Data.SqlClient.SqlCommand((string)g.kk.yxz() + w.ac.TBL_KYOKEN + (string)g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.aopv() + EscapeConsultSqlText(value) + (string)g.kk.aapp(), connection);
 				try
 				{
 					connection.Open();
@@ -289,7 +289,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				string sql = (string)g.kk.yxz() + w.ac.TBL_FILA_EXAM + (string)g.kk.aops() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopt() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
+				string sql = (string)g.kk.yxz() + w.ac.TBL_FILA_EXAM + (string)g.kk.aops() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopt() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
 				try
 				{
@@ -368,7 +368,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				string sql = (string)g.kk.yxz() + w.ac.TBL_NEKO_EXAM + (string)g.kk.aopp() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopq() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
+				string sql = (string)g.kk.yxz() + w.ac.TBL_NEKO_EXAM + (string)g.kk.aopp() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopq() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
 				try
 				{
@@ -447,7 +447,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				string sql = (string)g.kk.yxz() + w.ac.TBL_BEN_EXAM + (string)g.kk.aohy() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopn() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
+				string sql = (string)g.kk.yxz() + w.ac.TBL_BEN_EXAM + (string)g.kk.aohy() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopn() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
 				try
 				{
@@ -526,7 +526,7 @@ namespace EvviZo
 			bool exists = false;
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(w.ac.ConnectionString1))
 			{
-				string sql = (string)g.kk.yxz() + w.ac.TBL_NYO_EXAM + (string)g.kk.aohu() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopl() + Conversions.ToString(mta.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
+				string sql = (string)g.kk.yxz() + w.ac.TBL_NYO_EXAM + (string)g.kk.aohu() + w.ac.TBL_CONSULT_HISTORY + (string)g.kk.aopl() + Conversions.ToString(CurrentKarte.w) + (string)g.kk.amzw() + EscapeConsultSqlText(value) + (string)g.kk.aapp();
 				var command = new System.Data.SqlClient.SqlCommand(sql, connection);
 				try
 				{

@@ -227,7 +227,7 @@ namespace EvviZo
 			stringBuilder.Append(global::g.kk.amvw());
 			stringBuilder.Append(global::g.kk.zfh());
 			stringBuilder.Append(Conversions.ToString(_dayid));
-			stringBuilder.Append(global::g.kk.ypo() + Conversions.ToString(mta.w));
+			stringBuilder.Append(global::g.kk.ypo() + Conversions.ToString(CurrentKarte.w));
 			stringBuilder.Append(global::g.kk.zfi() + neko_exam_date + global::g.kk.ydw());
 			stringBuilder.Append(global::g.kk.zfi() + text5 + global::g.kk.ydw());
 			stringBuilder.Append(global::g.kk.zfi() + text + global::g.kk.ydw());
@@ -256,7 +256,7 @@ namespace EvviZo
 				while (num3 <= num4)
 				{
 					string arg = Conversions.ToString(iView) + global::g.kk.zae() + Conversions.ToString(num3);
-					Invoke(myf, new object[1]
+					Invoke(DispThumbnailHandler, new object[1]
 					{
 						arg
 					});
@@ -368,13 +368,13 @@ namespace EvviZo
 					sqlCommand.Transaction = sqlConnection.BeginTransaction();
 					int num = Conversions.ToInteger(itemROW[global::g.kk.ahax()]);
 					int num2 = a(imgPath, sqlCommand);
-					sqlCommand.CommandText = global::g.kk.yxz() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.ypz() + Conversions.ToString(mta.w) + global::g.kk.amzw() + imgPath.Replace("'", "''") + global::g.kk.aapp();
+					sqlCommand.CommandText = global::g.kk.yxz() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + global::g.kk.amzw() + imgPath.Replace("'", "''") + global::g.kk.aapp();
 					bool flag = (Conversions.ToInteger(sqlCommand.ExecuteScalar()) > 0);
 					StringBuilder stringBuilder = new StringBuilder();
 					if (Operators.CompareString(iImageKit, global::g.kk.ynu(), false) == 0)
 					{
 						int num3 = 1;
-						DataRow[] array = mya.Select(global::g.kk.anze() + Conversions.ToString(num), global::g.kk.anjc());
+						DataRow[] array = AttachmentTable.Select(global::g.kk.anze() + Conversions.ToString(num), global::g.kk.anjc());
 						int i = 0;
 						DataRow dataRow;
 						int num4;
@@ -392,7 +392,7 @@ namespace EvviZo
 						int num5 = 1;
 						if (flag)
 						{
-							DataRow[] array2 = mya.Select(global::g.kk.anze() + Conversions.ToString(num2), global::g.kk.anzg());
+							DataRow[] array2 = AttachmentTable.Select(global::g.kk.anze() + Conversions.ToString(num2), global::g.kk.anzg());
 							if (array2.Length > 0)
 							{
 								num5 = checked(Conversions.ToInteger(array2[0][global::g.kk.anjj()]) + 1);
@@ -408,7 +408,7 @@ namespace EvviZo
 					else
 					{
 						int num6 = 1;
-						DataRow[] array3 = mya.Select(global::g.kk.anzj() + Conversions.ToString(num), global::g.kk.anjc());
+						DataRow[] array3 = AttachmentTable.Select(global::g.kk.anzj() + Conversions.ToString(num), global::g.kk.anjc());
 						int j = 0;
 						while (j < array3.Length)
 						{
@@ -424,7 +424,7 @@ namespace EvviZo
 						int num8 = 1;
 						if (flag)
 						{
-							DataRow[] array4 = mya.Select(global::g.kk.anzj() + Conversions.ToString(num2), global::g.kk.anzg());
+							DataRow[] array4 = AttachmentTable.Select(global::g.kk.anzj() + Conversions.ToString(num2), global::g.kk.anzg());
 							if (array4.Length > 0)
 							{
 								num8 = checked(Conversions.ToInteger(array4[0][global::g.kk.anjj()]) + 1);
@@ -467,11 +467,11 @@ namespace EvviZo
 			wtf();
 			try
 			{
-				myb.Clear();
+				AttachmentList.Clear();
 				if (Operators.CompareString(_convSwStr, "", false) != 0)
 				{
-					myb.AddRange(wup(_convSwStr));
-					a(myb);
+					AttachmentList.AddRange(wup(_convSwStr));
+					a(AttachmentList);
 				}
 			}
 			catch (Exception ex)
@@ -488,14 +488,14 @@ namespace EvviZo
 			wtf();
 			try
 			{
-				myb.Clear();
-				DataRow[] array = mya.Select(null, global::g.kk.anyx());
+				AttachmentList.Clear();
+				DataRow[] array = AttachmentTable.Select(null, global::g.kk.anyx());
 				for (int i = 0; i < array.Length; i = checked(i + 1))
 				{
 					DataRow item = array[i];
-					myb.Add(item);
+					AttachmentList.Add(item);
 				}
-				a(myb);
+				a(AttachmentList);
 			}
 			catch (Exception ex)
 			{

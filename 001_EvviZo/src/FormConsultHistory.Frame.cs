@@ -683,13 +683,13 @@ namespace EvviZo
             internal static void AddFormHiding(object owner, FormHidingEventHandler handler)
             {
                 var form = (FormConsultHistory)owner;
-                form.mue = (FormHidingEventHandler)Delegate.Combine(form.mue, handler);
+                form.FormHidingEvent = (FormHidingEventHandler)Delegate.Combine(form.FormHidingEvent, handler);
             }
 
             internal static void RemoveFormHiding(object owner, FormHidingEventHandler handler)
             {
                 var form = (FormConsultHistory)owner;
-                form.mue = (FormHidingEventHandler)Delegate.Remove(form.mue, handler);
+                form.FormHidingEvent = (FormHidingEventHandler)Delegate.Remove(form.FormHidingEvent, handler);
             }
 
             internal static bool ConsultHistoryExists(object owner, int consultId, string value)
@@ -721,13 +721,13 @@ namespace EvviZo
             internal static void SuspendDrawing(Control control)
             {
                 var handleRef = new HandleRef(control, control.Handle);
-                SendMessage(handleRef, muf, IntPtr.Zero, IntPtr.Zero);
+                SendMessage(handleRef, WM_SETREDRAW, IntPtr.Zero, IntPtr.Zero);
             }
 
             internal static void ResumeDrawing(Control control)
             {
                 HandleRef handleRef = new(control, control.Handle);
-                int msg = muf;
+                int msg = WM_SETREDRAW;
                 var enable = new IntPtr(1);
                 SendMessage(handleRef, msg, enable, IntPtr.Zero);
                 control.Invalidate();

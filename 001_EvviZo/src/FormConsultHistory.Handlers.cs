@@ -151,7 +151,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			using (DialogReceptionHistory dialog = new DialogReceptionHistory(mta.aam, mta.w))
+			using (DialogReceptionHistory dialog = new DialogReceptionHistory(CurrentKarte.aam, CurrentKarte.w))
 			{
 				dialog.ShowDialog(this);
 			}
@@ -179,7 +179,7 @@ namespace EvviZo
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					command.CommandText = "SELECT * FROM " + global::w.ac.TBL_HOSP + " WHERE gairai_id = @pet_id";
-					command.Parameters.AddWithValue("@pet_id", mta.w);
+					command.Parameters.AddWithValue("@pet_id", CurrentKarte.w);
 					hosp.Load(command.ExecuteReader());
 				}
 			}
@@ -242,10 +242,10 @@ namespace EvviZo
 			}
 			string date = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]);
 			int historyId = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[(string)global::g.kk.ahax()]);
-			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(historyId, date, msz, mta, 0, row);
+			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(historyId, date, CurrentCustomer, CurrentKarte, 0, row);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -260,7 +260,7 @@ namespace EvviZo
 			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(row);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
+				F(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
 			}
 		}
 
@@ -330,7 +330,7 @@ namespace EvviZo
 				MessageBox.Show("処置・処方を削除できませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
-			F(mta.w, date);
+			F(CurrentKarte.w, date);
 		}
 
 		private void DeleteSoapButton_Click(object sender, EventArgs e)
@@ -449,9 +449,9 @@ namespace EvviZo
 
 		private void bkGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected stool exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvq).
+			// The selected stool exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of BenExamTable).
 			int index = bkGrid.Row - bkGrid.Rows.Fixed;
-			object id = index >= 0 && mvq != null && index < mvq.Rows.Count ? mvq.Rows[index][(string)global::g.kk.anqy()] : null;
+			object id = index >= 0 && BenExamTable != null && index < BenExamTable.Rows.Count ? BenExamTable.Rows[index][(string)global::g.kk.anqy()] : null;
 			benExamButton.Tag = id;
 			bkDelButton.Tag = id;
 			bkEditButton.Tag = id;
@@ -474,13 +474,13 @@ namespace EvviZo
 
 		private void btnReloadRep_Click(object sender, EventArgs e)
 		{
-			FillListGrid(GrdRep, myp);
+			FillListGrid(GrdRep, TreatTable);
 			c1FlexGridRep_SelChange(GrdRep, e);
 		}
 
 		private void btnReloadSoap_Click(object sender, EventArgs e)
 		{
-			FillListGrid(GrdSoap, myl);
+			FillListGrid(GrdSoap, SoapTable);
 			c1FlexGridSoap_SelChange(GrdSoap, e);
 		}
 
@@ -581,20 +581,20 @@ namespace EvviZo
 				return;
 			}
 			string date = wqv();
-			System.Data.DataRow[] comments = mwv == null ? new System.Data.DataRow[0] : mwv.Select((string)global::g.kk.ahbi() + " = '" + date.Replace("'", "''") + "'");
+			System.Data.DataRow[] comments = CommentTable == null ? new System.Data.DataRow[0] : CommentTable.Select((string)global::g.kk.ahbi() + " = '" + date.Replace("'", "''") + "'");
 			if (comments.Length > 0)
 			{
 				if (EditConsultComment(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(comments[0][0])))
 				{
-					F(mta.w, date);
+					F(CurrentKarte.w, date);
 				}
 				return;
 			}
-			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(date, mta.w);
+			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(date, CurrentKarte.w);
 			dialog.ShowDialog(this);
 			if (dialog.is_registered && AddConsultComment(dialog.co_ds))
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -709,9 +709,9 @@ namespace EvviZo
 				p(Texts.InfoMov);
 			}
 			// The image list (画像一覧) of the pet is read again.
-			if (mta != null)
+			if (CurrentKarte != null)
 			{
-				DispImageGrid(mta.w);
+				DispImageGrid(CurrentKarte.w);
 			}
 		}
 
@@ -751,10 +751,10 @@ namespace EvviZo
 				return;
 			}
 			string date = wqv();
-			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(mta.w, date);
+			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(CurrentKarte.w, date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -765,10 +765,10 @@ namespace EvviZo
 				return;
 			}
 			string date = wqv();
-			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(mta.w, FindHistoryId(mta.w, date), date);
+			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(CurrentKarte.w, FindHistoryId(CurrentKarte.w, date), date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -784,9 +784,9 @@ namespace EvviZo
 				return;
 			}
 			string date = wqv();
-			if (a(FindHistoryId(mta.w, date), mta.w, date))
+			if (a(FindHistoryId(CurrentKarte.w, date), CurrentKarte.w, date))
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -797,10 +797,10 @@ namespace EvviZo
 				return;
 			}
 			string date = wqv();
-			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(mta.w, FindHistoryId(mta.w, date));
+			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(CurrentKarte.w, FindHistoryId(CurrentKarte.w, date));
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -812,7 +812,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (SaveSpec(0, FindHistoryId(mta.w, wqv())))
+			if (SaveSpec(0, FindHistoryId(CurrentKarte.w, wqv())))
 			{
 				ShowSpecList();
 			}
@@ -834,7 +834,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			DialogEkarteAccont dialog = new DialogEkarteAccont(specId, "", msz, mta);
+			DialogEkarteAccont dialog = new DialogEkarteAccont(specId, "", CurrentCustomer, CurrentKarte);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
 				ShowSpecList();
@@ -871,10 +871,10 @@ namespace EvviZo
 				return;
 			}
 			string date = wqv();
-			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, msz, mta, 0);
+			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, CurrentCustomer, CurrentKarte, 0);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				F(CurrentKarte.w, date);
 			}
 		}
 
@@ -946,9 +946,9 @@ namespace EvviZo
 
 		private void fkGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected filaria exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvi).
+			// The selected filaria exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of FilaExamTable).
 			int index = fkGrid.Row - fkGrid.Rows.Fixed;
-			object id = index >= 0 && mvi != null && index < mvi.Rows.Count ? mvi.Rows[index][(string)global::g.kk.anqv()] : null;
+			object id = index >= 0 && FilaExamTable != null && index < FilaExamTable.Rows.Count ? FilaExamTable.Rows[index][(string)global::g.kk.anqv()] : null;
 			fkPrintButton.Tag = id;
 			fkDelButton.Tag = id;
 			fkEditButton.Tag = id;
@@ -1096,9 +1096,9 @@ namespace EvviZo
 
 		private void nkGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected cat exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvk).
+			// The selected cat exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of NekoExamTable).
 			int index = nkGrid.Row - nkGrid.Rows.Fixed;
-			object id = index >= 0 && mvk != null && index < mvk.Rows.Count ? mvk.Rows[index][(string)global::g.kk.anqw()] : null;
+			object id = index >= 0 && NekoExamTable != null && index < NekoExamTable.Rows.Count ? NekoExamTable.Rows[index][(string)global::g.kk.anqw()] : null;
 			nkPrintButton.Tag = id;
 			nkDelButton.Tag = id;
 			nkEditButton.Tag = id;
@@ -1151,9 +1151,9 @@ namespace EvviZo
 
 		private void nyGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected urine exam goes to the panel's delete and edit buttons (grid row N is row N - 1 of mvm).
+			// The selected urine exam goes to the panel's delete and edit buttons (grid row N is row N - 1 of NyoExamTable).
 			int index = nyGrid.Row - nyGrid.Rows.Fixed;
-			object id = index >= 0 && mvm != null && index < mvm.Rows.Count ? mvm.Rows[index][(string)global::g.kk.anqx()] : null;
+			object id = index >= 0 && NyoExamTable != null && index < NyoExamTable.Rows.Count ? NyoExamTable.Rows[index][(string)global::g.kk.anqx()] : null;
 			nyDelButton.Tag = id;
 			nyEditButton.Tag = id;
 		}
@@ -1241,21 +1241,21 @@ namespace EvviZo
 		{
 			// The kinds of entry the karte shows are chosen below the filter button; the karte of the
 			// day is shown again with them.
-			if (mzp == null)
+			if (HistoryFilterShown == null)
 			{
-				mzp = new bool[] { true, true, true, true, true, true, true };
+				HistoryFilterShown = new bool[] { true, true, true, true, true, true, true };
 			}
 			Control button = (Control)sender;
-			DialogEkarteHistoryFilter filter = new DialogEkarteHistoryFilter(button.PointToScreen(new System.Drawing.Point(0, button.Height)), Array.TrueForAll(mzp, shown => shown), mzp);
+			DialogEkarteHistoryFilter filter = new DialogEkarteHistoryFilter(button.PointToScreen(new System.Drawing.Point(0, button.Height)), Array.TrueForAll(HistoryFilterShown, shown => shown), HistoryFilterShown);
 			if (filter.ShowDialog(this) != DialogResult.OK)
 			{
 				return;
 			}
 			if (filter.is_disp_all)
 			{
-				for (int i = 0; i < mzp.Length; i++)
+				for (int i = 0; i < HistoryFilterShown.Length; i++)
 				{
-					mzp[i] = true;
+					HistoryFilterShown[i] = true;
 				}
 			}
 			ShowConsultDay(wqv());
@@ -1330,7 +1330,7 @@ namespace EvviZo
 		private void yf(object sender, EventArgs e)
 		{
 			// A link of a record's heading on the karte's page (nak joins it): a() wrote the link
-			// (mxi, mxk, mxj, mxl), the record's kind (mxm ... mxw) and the record's id before the
+			// (CertificateLink, LabelLink, EditLink, DeleteLink), the record's kind (SoapKind ... KyokenKind) and the record's id before the
 			// heading; the kind's dispatcher does the link's job for the record.
 			HtmlElement element = sender as HtmlElement;
 			if (element == null)
@@ -1345,48 +1345,48 @@ namespace EvviZo
 			}
 			string link = tag[0];
 			string kind = tag[1];
-			if (kind == mxm)
+			if (kind == SoapKind)
 			{
 				y(link, id);
 			}
-			else if (kind == mxn)
+			else if (kind == CommentKind)
 			{
 				t(link, id);
 			}
-			else if (kind == mxo)
+			else if (kind == BloodExamKind)
 			{
 				// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
 				wvt(link, id, wqv());
 			}
-			else if (kind == mxp)
+			else if (kind == FilaExamKind)
 			{
 				v(link, id);
 			}
-			else if (kind == mxq)
+			else if (kind == NekoExamKind)
 			{
 				G(link, id);
 			}
-			else if (kind == mxr)
+			else if (kind == NyoExamKind)
 			{
 				H(link, id);
 			}
-			else if (kind == mxs)
+			else if (kind == BenExamKind)
 			{
 				r(link, id);
 			}
-			else if (kind == mxt)
+			else if (kind == VacKind)
 			{
 				q(link, id);
 			}
-			else if (kind == mxu)
+			else if (kind == FilaKind)
 			{
 				K(link, id);
 			}
-			else if (kind == mxv)
+			else if (kind == NomiKind)
 			{
 				s(link, id);
 			}
-			else if (kind == mxw)
+			else if (kind == KyokenKind)
 			{
 				d(link, id);
 			}
@@ -1595,7 +1595,7 @@ namespace EvviZo
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					command.CommandText = "DELETE FROM " + global::w.ac.TBL_CONSULT_HISTORY + " WHERE gairai_id = @pet_id AND consult_day = @consult_day";
-					command.Parameters.AddWithValue("@pet_id", mta.w);
+					command.Parameters.AddWithValue("@pet_id", CurrentKarte.w);
 					command.Parameters.AddWithValue("@consult_day", date);
 					command.ExecuteNonQuery();
 				}
@@ -1619,7 +1619,7 @@ namespace EvviZo
 			a(sender, e);
 		}
 
-		// WM_SETREDRAW (muf) stops and restarts the drawing of a control while it is refilled.
+		// WM_SETREDRAW stops and restarts the drawing of a control while it is refilled.
 		[DllImport("user32.dll")]
 		private static extern IntPtr SendMessage(HandleRef hWnd, int msg, IntPtr wParam, IntPtr lParam);
 

@@ -160,11 +160,11 @@ namespace EvviZo
 			}
 			else
 			{
-				command.CommandText = (string)global::g.kk.yxz() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(mta.w) + (string)global::g.kk.apmn() + date + (string)global::g.kk.aapp();
+				command.CommandText = (string)global::g.kk.yxz() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)global::g.kk.apmn() + date + (string)global::g.kk.aapp();
 				int count = Conversions.ToInteger(command.ExecuteScalar());
 				if (count > 0)
 				{
-					command.CommandText = (string)global::g.kk.apmk() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(mta.w) + (string)global::g.kk.apmn() + date + (string)global::g.kk.aapp();
+					command.CommandText = (string)global::g.kk.apmk() + global::w.ac.TBL_CONSULT_HISTORY + (string)global::g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)global::g.kk.apmn() + date + (string)global::g.kk.aapp();
 					historyId = Conversions.ToInteger(command.ExecuteScalar());
 				}
 				else
@@ -178,8 +178,8 @@ namespace EvviZo
 					stringBuilder.Append((string)global::g.kk.apmq());
 					stringBuilder.Append((string)global::g.kk.apmr());
 					stringBuilder.Append((string)global::g.kk.zfh());
-					stringBuilder.Append(mta.w);
-					stringBuilder.Append((string)global::g.kk.zfi() + mta.aao + (string)global::g.kk.ydw());
+					stringBuilder.Append(CurrentKarte.w);
+					stringBuilder.Append((string)global::g.kk.zfi() + CurrentKarte.aao + (string)global::g.kk.ydw());
 					stringBuilder.Append((string)global::g.kk.zfi() + date + (string)global::g.kk.ydw());
 					stringBuilder.Append((string)global::g.kk.apms());
 					stringBuilder.Append((string)global::g.kk.apmt());
@@ -466,18 +466,18 @@ namespace EvviZo
 
 		private void OverlayPaint(object sender, PaintEventArgs e)
 		{
-			if (muh != null)
+			if (Overlay != null)
 			{
-				muh.wv();
+				Overlay.wv();
 			}
 		}
 
 		private void ReleaseOverlay()
 		{
-			if (muh != null)
+			if (Overlay != null)
 			{
-				muh.bH();
-				muh = null;
+				Overlay.bH();
+				Overlay = null;
 			}
 		}
 
@@ -545,12 +545,12 @@ namespace EvviZo
 					object value = RuntimeHelpers.GetObjectValue(sqlCommand.ExecuteScalar());
 					if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(value)) && Operators.CompareString(Conversions.ToString(value), vital.date, false) == 0)
 					{
-						sqlCommand.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PETDATA + (string)global::g.kk.ankm() + Conversions.ToString(vital.bw) + (string)global::g.kk.ypz() + Conversions.ToString(mta.w) + (string)global::g.kk.yqa();
+						sqlCommand.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PETDATA + (string)global::g.kk.ankm() + Conversions.ToString(vital.bw) + (string)global::g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)global::g.kk.yqa();
 						sqlCommand.ExecuteNonQuery();
 					}
 					if (Operators.CompareString(Conversions.ToString(sqlCommand.ExecuteScalar()), vital.date, false).Equals(0) && vital.bw > 0.0)
 					{
-						sqlCommand.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PETDATA + (string)global::g.kk.ankm() + Conversions.ToString(vital.bw) + (string)global::g.kk.ypz() + Conversions.ToString(mta.w) + (string)global::g.kk.yqa();
+						sqlCommand.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PETDATA + (string)global::g.kk.ankm() + Conversions.ToString(vital.bw) + (string)global::g.kk.ypz() + Conversions.ToString(CurrentKarte.w) + (string)global::g.kk.yqa();
 						sqlCommand.ExecuteNonQuery();
 					}
 				}

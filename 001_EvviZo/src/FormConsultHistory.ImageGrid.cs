@@ -91,7 +91,7 @@ namespace EvviZo
 									// row of this query is compared; if no row is found the scalar
 									// is null and converts to an empty string, so an empty latest
 									// memo would still match.
-									gny.CommandText = (string) (("select " + modTacker.CLM_TREATMENT_MEMO) + (" from " + modTacker.TBL_CONSULT_HISTORY) + (" Where " + modTacker.CLM_PATIENT_ID) + (" = " + Conversions.ToString(mta.seqNo)));
+									gny.CommandText = (string) (("select " + modTacker.CLM_TREATMENT_MEMO) + (" from " + modTacker.TBL_CONSULT_HISTORY) + (" Where " + modTacker.CLM_PATIENT_ID) + (" = " + Conversions.ToString(CurrentKarte.seqNo)));
 
 									// 治療メモが一致したら、治療費合計を更新する
 
@@ -100,7 +100,7 @@ namespace EvviZo
 										// straight into the SQL; a value like 1500.00 becomes "=
 										// 1500.00", so the conversion culture decides the decimal
 										// separator.
-										gny.CommandText = (string) (("update " + modTacker.TBL_PETDATA) + (" SET " + modTacker.CLM_PET_TOTAL_TREATMENT_CHARGE) + (" = " + Conversions.ToString(chargeTot)) + (" Where " + modTacker.CLM_PATIENT_ID) + (" = " + Conversions.ToString(mta.seqNo)) + (" and " + modTacker.CLM_DEL_FLG) + (" = 0"));
+										gny.CommandText = (string) (("update " + modTacker.TBL_PETDATA) + (" SET " + modTacker.CLM_PET_TOTAL_TREATMENT_CHARGE) + (" = " + Conversions.ToString(chargeTot)) + (" Where " + modTacker.CLM_PATIENT_ID) + (" = " + Conversions.ToString(CurrentKarte.seqNo)) + (" and " + modTacker.CLM_DEL_FLG) + (" = 0"));
 										gny.ExecuteNonQuery();
 									}
 								}
@@ -128,36 +128,36 @@ namespace EvviZo
 			{
                 // 画像の表示
 
-                if (this.mzq == null)
+                if (this.ImageGridTable == null)
                     {
-					this.mzq = new DataTable();
-					this.mzq.Columns.Add(modTacker.CLM_IMAGE_TYPE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_RE_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.mzq.Columns.Add(modTacker.CLM_UPD_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.mzq.Columns.Add(modTacker.CLM_DR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_INSPECTOR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.mzq.Columns.Add(modTacker.CLM_CONDITION_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.mzq.Columns.Add(modTacker.CLM_FIELD_1, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_FIELD_2, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_FIELD_3, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_FIELD_4, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_FIELD_5, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_IMAGE_FILE_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_IMAGE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.mzq.Columns.Add(modTacker.CLM_TREATMENT_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.mzq.Columns.Add(modTacker.CLM_IMAGE_VIEW_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					// mzr gets the same column layout as mzq but no rows; both tables are built
+					this.ImageGridTable = new DataTable();
+					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE_TYPE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_RE_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_UPD_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_DR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_INSPECTOR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_CONDITION_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_1, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_2, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_3, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_4, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_5, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE_FILE_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_TREATMENT_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE_VIEW_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					// mzr gets the same column layout as ImageGridTable but no rows; both tables are built
 					// once and then only cleared on later calls, so the grid keeps binding to the
 					// same instances.
-					this.mzr = this.mzq.Clone();
+					this.mzr = this.ImageGridTable.Clone();
 				}
 				else
 				{
-					this.mzq.Clear();
+					this.ImageGridTable.Clear();
 					this.mzr.Clear();
 				}
 
-				// Image rows are added before memo rows, so in mzq all images come first, each
+				// Image rows are added before memo rows, so in ImageGridTable all images come first, each
 				// group in its own sort order, not one combined date order.
 				SetImageImformationGridDataSorc(consultId);
 				SetTreatmentMemoData(consultId);
@@ -208,7 +208,7 @@ namespace EvviZo
 
 				foreach (DataRow dr in newDt.Rows) {
 
-					 DataRow ndr = this.mzq.NewRow();
+					 DataRow ndr = this.ImageGridTable.NewRow();
 
 					// 種別
 					string strInspectorName = "";
@@ -248,7 +248,7 @@ namespace EvviZo
 					// string-typed.
 					ndr[modTacker.CLM_IMAGE_VIEW_DATE] = Interaction.IIf(Information.IsDBNull(RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_IMG_VIEW_DATE])) == true, "", RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_IMG_VIEW_DATE]));
 
-                    this.mzq.Rows.Add(ndr);
+                    this.ImageGridTable.Rows.Add(ndr);
 				}
 
 			}
@@ -291,7 +291,7 @@ namespace EvviZo
 
 				foreach (DataRow dr in newDt.Rows) {
 
-					 DataRow ndr = this.mzq.NewRow();
+					 DataRow ndr = this.ImageGridTable.NewRow();
 
 					// Memo rows carry no file name; their picture comes from the image column
 					// instead, which is what SaveFileAs reads for memos.
@@ -313,7 +313,7 @@ namespace EvviZo
 					ndr[modTacker.CLM_IMAGE_VIEW_DATE] = RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_MEMO_VIEW_DATE]);
 					ndr[modTacker.CLM_TREATMENT_MEMO] = RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_TREATMENT_MEMO]);
 
-                    this.mzq.Rows.Add(ndr);
+                    this.ImageGridTable.Rows.Add(ndr);
 				}
 
 			}
@@ -368,13 +368,13 @@ namespace EvviZo
 
             // Any earlier menu is disposed first so only one context menu exists at a time and its
             // handlers do not pile up.
-            if ((mzz != null)) {
-				mzz.Dispose();
-				mzz = null;
+            if ((ImagePaneMenu != null)) {
+				ImagePaneMenu.Dispose();
+				ImagePaneMenu = null;
 			}
 
-			mzz = new ContextMenuStrip();
-			mzz.ItemClicked += mzz_ItemClicked;
+			ImagePaneMenu = new ContextMenuStrip();
+			ImagePaneMenu.ItemClicked += ImagePaneMenu_ItemClicked;
 				
 			ToolStripItem ts;
 
@@ -382,28 +382,28 @@ namespace EvviZo
 			if (Operators.CompareString(p.ImageType, modTacker.CST_PUB_NAME_CONST.IMG_PICTURE, false) == 0) {
 				// The mail reply item is only added for pictures, so handlers must not expect it
 				// for other kinds.
-				ts = mzz.Items.Add(modTacker.CST_PUB_NAME_CONST.REPLY_MAIL);
+				ts = ImagePaneMenu.Items.Add(modTacker.CST_PUB_NAME_CONST.REPLY_MAIL);
 				ts.Name = "ReplyMail";
 			}
 					
-			ts = mzz.Items.Add((string) (p.ImageType + modTacker.CST_PUB_NAME_CONST.SHOW_VIEW_MENU));
+			ts = ImagePaneMenu.Items.Add((string) (p.ImageType + modTacker.CST_PUB_NAME_CONST.SHOW_VIEW_MENU));
 			ts.Name = "copyPic";
 
-			ts = mzz.Items.Add(modTacker.CST_PUB_NAME_CONST.SAVE_FILE);
+			ts = ImagePaneMenu.Items.Add(modTacker.CST_PUB_NAME_CONST.SAVE_FILE);
 			ts.Name = "SaveFile";
 			// The pane travels in Tag so the click handler knows which item the menu was opened
 			// for.
-			mzz.Tag = p;
+			ImagePaneMenu.Tag = p;
 
 			//コンテキストメニュー表示
 			Point p1 = Cursor.Position;
-			mzz.Show(p1);
+			ImagePaneMenu.Show(p1);
 		}
 
-		private void mzz_ItemClicked(object sender, ToolStripItemClickedEventArgs e)
+		private void ImagePaneMenu_ItemClicked(object sender, ToolStripItemClickedEventArgs e)
 		{
-			if ((mzz != null)) {
-				UserCtrlImagePane p = (UserCtrlImagePane)mzz.Tag;
+			if ((ImagePaneMenu != null)) {
+				UserCtrlImagePane p = (UserCtrlImagePane)ImagePaneMenu.Tag;
 
 				string strName = e.ClickedItem.Name;
 				if (Operators.CompareString(strName, "ReplyMail", false) == 0) {
@@ -414,8 +414,8 @@ namespace EvviZo
 					SaveFileAs(p);
 				}
 				// The menu is disposed after one choice, so each right-click builds a fresh one.
-				mzz.Dispose();
-				mzz = null;
+				ImagePaneMenu.Dispose();
+				ImagePaneMenu = null;
 
 			}
 		}
@@ -446,9 +446,9 @@ namespace EvviZo
 
 						//保存先ファイルパス
 						string fileName = fileDia.FileName;
-						// A memo is found by its sequence number in mzq; if no row matches,
+						// A memo is found by its sequence number in ImageGridTable; if no row matches,
 						// drs2[0] throws and the catch below shows the save error message.
-						DataRow[] drs2 = this.mzq.Select(modTacker.CLM_SEQ + "=" + Conversions.ToString(p.SequenceNo));
+						DataRow[] drs2 = this.ImageGridTable.Select(modTacker.CLM_SEQ + "=" + Conversions.ToString(p.SequenceNo));
 						Image img = My.MyProject.Forms.MDIParentStart.childFormConsultHistory.getImageDataFromByte(drs2[0]);
 						img.Save(fileName, System.Drawing.Imaging.ImageFormat.Png);
                         modPublic.ShowNotice(System.IO.Path.GetFileName(fileName) + modTacker.CST_PUB_NAME_CONST.SAVE_MESSAGE);

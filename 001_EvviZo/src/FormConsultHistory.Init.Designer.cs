@@ -541,7 +541,7 @@ namespace EvviZo
 			C1SuperTooltip1 = new C1.Win.C1SuperTooltip.C1SuperTooltip();
 			C1Report1 = new C1.C1Report.C1Report();
 			C1ContextMenu1 = new C1.Win.C1Command.C1ContextMenu();
-			mvr = new C1.Win.C1SuperTooltip.C1SuperTooltip();
+			LabelTooltip = new C1.Win.C1SuperTooltip.C1SuperTooltip();
 			NextButton = new Label();
 			ExportDropDown = new Panel();
 			SaveButton = new Label();
@@ -1123,7 +1123,7 @@ namespace EvviZo
 			mrs = new System.Windows.Forms.Button();
 			mru = new System.Windows.Forms.PictureBox();
 			msq = new System.Windows.Forms.RadioButton();
-			mxh = new System.Windows.Forms.WebBrowser();
+			ImagePageBrowser = new System.Windows.Forms.WebBrowser();
 			panel14.SuspendLayout();
 			panel13.SuspendLayout();
 			consultHistoryPanel.SuspendLayout();
@@ -5259,12 +5259,12 @@ namespace EvviZo
 			msq.AutoSize = true;
 			msq.CheckedChanged += nbw;
 			// 
-			// mxh
+			// ImagePageBrowser
 			// 
-			mxh.Location = new Point(8, 6062);
-			mxh.Name = "mxh";
-			mxh.Size = new Size(480, 320);
-			mxh.DocumentCompleted += OnWebBrowserDocumentCompleted;
+			ImagePageBrowser.Location = new Point(8, 6062);
+			ImagePageBrowser.Name = "ImagePageBrowser";
+			ImagePageBrowser.Size = new Size(480, 320);
+			ImagePageBrowser.DocumentCompleted += OnWebBrowserDocumentCompleted;
 			// 
 			// sizerLight
 			// 
@@ -5293,7 +5293,7 @@ namespace EvviZo
 			// C1ContextMenu1
 			// 
 			// 
-			// mvr
+			// LabelTooltip
 			// 
 			// 
 			// FormConsultHistory
@@ -5691,7 +5691,7 @@ namespace EvviZo
 			Controls.Add(mrs);
 			Controls.Add(mru);
 			Controls.Add(msq);
-			Controls.Add(mxh);
+			Controls.Add(ImagePageBrowser);
 			Name = "FormConsultHistory";
 			Text = "FormConsultHistory";
 			((ISupportInitialize)mru).EndInit();

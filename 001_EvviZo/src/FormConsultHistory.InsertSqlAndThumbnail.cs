@@ -199,7 +199,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
             // by the caller.
             sql.Append(
                 (string)global::g.kk.ypo()
-                + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.mta.w)
+                + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.CurrentKarte.w)
 
             );
             sql.Append(
@@ -366,7 +366,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
             );
             sql.Append(
                 (string)global::g.kk.ypo()
-                + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.mta.w)
+                + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.CurrentKarte.w)
 
             );
             sql.Append(
@@ -520,7 +520,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
             );
             sql.Append(
                 (string)global::g.kk.ypo()
-                + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.mta.w)
+                + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.CurrentKarte.w)
 
             );
             sql.Append(
@@ -678,7 +678,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
             buf += (string)global::g.kk.amvw();
             buf += (string)global::g.kk.zfh();
             buf += Microsoft.VisualBasic.CompilerServices.Conversions.ToString(id);
-            buf += (string)global::g.kk.ypo() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.mta.w);
+            buf += (string)global::g.kk.ypo() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.CurrentKarte.w);
             // Only the caller's text is escaped. The test names and results come from fixed
             // members.
             buf += (string)global::g.kk.zfi() + EscapeLiteral(text) + global::g.kk.ydw();
@@ -1081,7 +1081,7 @@ public partial class FormConsultHistory : System.Windows.Forms.Form
                 command.CommandText = (string)global::g.kk.yyj() + global::w.ac.TBL_PETDATA + (string)global::g.kk.amtv();
                 command.ExecuteNonQuery();
                 // Cleared only after the pet data statement succeeds.
-                this.mta.p = "";
+                this.CurrentKarte.p = "";
                 command.CommandText = (string)global::g.kk.amtw() + global::w.ac.TBL_VISITOR + (string)global::g.kk.yqa();
                 command.ExecuteNonQuery();
             }

@@ -107,25 +107,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         u(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         wD(hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         Q(hakenIndex, miruTermed);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         __n7902699be42c8a8e46fbbb45(hakenIndex, miruTermed);
                         break;
@@ -137,25 +137,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         wa(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.FilaExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wR(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         w6(hakenIndex);
                         break;
@@ -167,25 +167,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         wc(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.NekoExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wT(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         wO(hakenIndex);
                         break;
@@ -197,25 +197,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         wQ(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.NyoExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wL(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         wB(hakenIndex);
                         break;
@@ -227,25 +227,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         we(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.BenExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wU(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         w5(hakenIndex);
                         break;
@@ -257,7 +257,7 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
                         wo(hakenIndex);
                         break;
@@ -269,25 +269,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         wH(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.Vac, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wp(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         wZ(hakenIndex);
                         break;
@@ -299,25 +299,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         wK(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.Fila, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wI(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         wY(hakenIndex);
                         break;
@@ -329,19 +329,19 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxk:
+                case var @case when @case == LabelLink:
                     {
                         a(ConsultTypeEnum.Nomi, hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxj:
+                case var case1 when case1 == EditLink:
                     {
                         wn(hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxl:
+                case var case2 when case2 == DeleteLink:
                     {
                         wk(hakenIndex);
                         break;
@@ -353,25 +353,25 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
                         wE(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
                         a(ConsultTypeEnum.Kyoken, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
                         wf(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
                         wC(hakenIndex);
                         break;
@@ -405,13 +405,13 @@ namespace EvviZo
                 sql_cmd.CommandText = sb.ToString();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                myl = dt_work.Clone();
+                SoapTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i1 = 0;
                 for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
                 {
                     DataRow dr = dr_arr[i1];
-                    myl.ImportRow(dr);
+                    SoapTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -426,13 +426,13 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
                         wi(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxl:
+                case var case1 when case1 == DeleteLink:
                     {
                         wl(hakenIndex);
                         break;
@@ -449,7 +449,7 @@ namespace EvviZo
                 MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk,
                 MessageBoxDefaultButton.Button2) == DialogResult.Yes)
             {
-                DataRow[] dr_arr = myl.Select(global::g.kk.anox() + Conversions.ToString(hakenIndex));
+                DataRow[] dr_arr = SoapTable.Select(global::g.kk.anox() + Conversions.ToString(hakenIndex));
                 if (dr_arr.Length > 0)
                 {
                     DataRow dr = dr_arr[0];
@@ -481,7 +481,7 @@ namespace EvviZo
                         global::w.EtcFunction.ShowNotice(global::g.kk.anoy(), global::EvviZo.My.MyProject.Forms.MDIParentStart);
 
                         // データ取得
-                        F(mta.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
+                        F(CurrentKarte.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
                     }
                     catch (Exception ex)
                     {
@@ -522,13 +522,13 @@ namespace EvviZo
                 sql_cmd.CommandText = sb.ToString();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mym = dt_work.Clone();
+                ConsultSummaryTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i1 = 0;
                 for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
                 {
                     DataRow dr = dr_arr[i1];
-                    mym.ImportRow(dr);
+                    ConsultSummaryTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -543,7 +543,7 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
                         wu(hakenIndex);
                         break;
@@ -559,16 +559,16 @@ namespace EvviZo
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_COMMENT + global::g.kk.anoh() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anoi() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_COMMENT + global::g.kk.anoh() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anoi() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mwv = dt_work.Clone();
+                CommentTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mwv.ImportRow(dr);
+                    CommentTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -583,13 +583,13 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
                         wm(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxl:
+                case var case1 when case1 == DeleteLink:
                     {
                         wP(hakenIndex);
                         break;
@@ -601,12 +601,12 @@ namespace EvviZo
         {
             if (!K(haqrdno))
                 return;
-            var sm_kensa = new DialogKensaAddEdit(haqrdno, mta);
+            var sm_kensa = new DialogKensaAddEdit(haqrdno, CurrentKarte);
             sm_kensa.FormClosing += frm_kensa_addedit_FormClosing;
             sm_kensa.ShowDialog(this);
             if (sm_kensa.is_registered)
             {
-                F(mta.w, haqrdno);
+                F(CurrentKarte.w, haqrdno);
             }
         }
 
@@ -617,17 +617,17 @@ namespace EvviZo
             {
                 MessageBox.Show(global::g.kk.annw(), global::g.kk.annx(),
                     MessageBoxButtons.OK, MessageBoxIcon.Information);
-                F(mta.w, haqrdno);
+                F(CurrentKarte.w, haqrdno);
             }
             else if (K(haqrdno))
             {
-                using (var frm_filariaexamadd = new DialogFilariaExamAdd(mta.w, haqrdno))
+                using (var frm_filariaexamadd = new DialogFilariaExamAdd(CurrentKarte.w, haqrdno))
                 {
                     frm_filariaexamadd.FormClosing += h;
                     frm_filariaexamadd.ShowDialog();
                     if (frm_filariaexamadd.m_is_regist)
                     {
-                        F(mta.w, haqrdno);
+                        F(CurrentKarte.w, haqrdno);
                     }
                 }
             }
@@ -640,16 +640,16 @@ namespace EvviZo
             {
                 MessageBox.Show(global::g.kk.annu(), global::g.kk.annv(),
                     MessageBoxButtons.OK, MessageBoxIcon.Information);
-                F(mta.w, haqrdno);
+                F(CurrentKarte.w, haqrdno);
             }
             else if (K(haqrdno))
             {
-                var sm_kensa = new DialogNekoExamAdd(mta.w, haqrdno);
+                var sm_kensa = new DialogNekoExamAdd(CurrentKarte.w, haqrdno);
                 sm_kensa.FormClosing += NekoExamAdd_FormClosing;
                 sm_kensa.ShowDialog(this);
                 if (sm_kensa.is_registered)
                 {
-                    F(mta.w, haqrdno);
+                    F(CurrentKarte.w, haqrdno);
                 }
             }
         }
@@ -658,12 +658,12 @@ namespace EvviZo
         {
             if (!K(haqrdno))
                 return;
-            var close_form = new DialogNyoExamAddEdit(haqrdno, mvn);
+            var close_form = new DialogNyoExamAddEdit(haqrdno, NyoExamItems);
             close_form.FormClosing += __n2c624232cdd221771294dfbb;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
-                F(mta.w, haqrdno);
+                F(CurrentKarte.w, haqrdno);
             }
         }
 
@@ -676,7 +676,7 @@ namespace EvviZo
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
-                F(mta.w, haqrdno);
+                F(CurrentKarte.w, haqrdno);
             }
         }
 
@@ -684,16 +684,16 @@ namespace EvviZo
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + global::g.kk.annn() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anno() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + global::g.kk.annn() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anno() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mwa = dt_work.Clone();
+                BloodExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mwa.ImportRow(dr);
+                    BloodExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -712,16 +712,16 @@ namespace EvviZo
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_FILA_EXAM + global::g.kk.annm() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_FILA_EXAM + global::g.kk.annm() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvi = dt_work.Clone();
+                FilaExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvi.ImportRow(dr);
+                    FilaExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -740,16 +740,16 @@ namespace EvviZo
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + global::g.kk.annk() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.annl() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + global::g.kk.annk() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.annl() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvk = dt_work.Clone();
+                NekoExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvk.ImportRow(dr);
+                    NekoExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -768,16 +768,16 @@ namespace EvviZo
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_NYO_EXAM + global::g.kk.annj() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_NYO_EXAM + global::g.kk.annj() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvm = dt_work.Clone();
+                NyoExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvm.ImportRow(dr);
+                    NyoExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -796,16 +796,16 @@ namespace EvviZo
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_BEN_EXAM + global::g.kk.anni() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_BEN_EXAM + global::g.kk.anni() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvq = dt_work.Clone();
+                BenExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvq.ImportRow(dr);
+                    BenExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -842,13 +842,13 @@ namespace EvviZo
                 sql_cmd.CommandText = sb.ToString();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                myo = dt_work.Clone();
+                EtcExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i1 = 0;
                 for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
                 {
                     DataRow dr = dr_arr[i1];
-                    myo.ImportRow(dr);
+                    EtcExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)

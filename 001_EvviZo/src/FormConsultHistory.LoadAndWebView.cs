@@ -99,7 +99,7 @@ namespace EvviZo
 			sb.Append(ConstantData.SQL_SELECT_PetName + DbCommon.TBL_PETDATA + ConstantData.SQL_SELECT_PetNameEND);
 			sb.Append(ConstantData.SQL_SELECT_COLUMN_VisitorId + DbCommon.TBL_VISITOR + ConstantData.SQL_SELECT_OwnerEND);
 			sb.Append(ConstantData.SQL_SELECT_FROM_PetConsultHistory);
-			sb.Append(ConstantData.SQL_WHERE_PetInfoKarteId + Conversions.ToString(mta.PetId));
+			sb.Append(ConstantData.SQL_WHERE_PetInfoKarteId + Conversions.ToString(CurrentKarte.PetId));
 			// The cutoff is built from today's date at call time, in the SQL date format, and
 			// closed with a quote.
 			sb.Append(ConstantData.SQL_WHERE_OLDER_THAN_WEEKS + DateAndTime.Today.ToString(ConstantData.SQL_DATE_FORMAT_DAY) + ConstantData.SQL_QUOTE);
@@ -294,7 +294,7 @@ namespace EvviZo
 			try
 			{
 				//画像テーブルのシステムIDを取得
-				int MySysId = mta.SystemId;
+				int MySysId = CurrentKarte.SystemId;
 
 				string uname = "";
 				string hname = "";
@@ -406,28 +406,28 @@ namespace EvviZo
 
 			// The previous menu is disposed before a new one is built, so only one context menu
 			// for this form exists at a time.
-			if (mxb != null)
+			if (ImageDataMenu != null)
 			{
-				mxb.Dispose();
-				mxb = null;
+				ImageDataMenu.Dispose();
+				ImageDataMenu = null;
 			}
 
-			mxb = new ContextMenuStrip();
-			mxb.ItemClicked += OnClickMenuItem;
-			ToolStripItem tsi = mxb.Items.Add(ConstantData.Title_Image_ContextOpen);
+			ImageDataMenu = new ContextMenuStrip();
+			ImageDataMenu.ItemClicked += OnClickMenuItem;
+			ToolStripItem tsi = ImageDataMenu.Items.Add(ConstantData.Title_Image_ContextOpen);
 			tsi.Name = ConstantData.CallEventType_ContextOpen;
 			// The Tag carries the clicked image control to OnClickMenuItem.
-			mxb.Tag = ctrlUserCtrlImageDataSend;
+			ImageDataMenu.Tag = ctrlUserCtrlImageDataSend;
 
 			Point pnt = Cursor.Position;
-			mxb.Show(pnt);
+			ImageDataMenu.Show(pnt);
 		}
 
 		private void OnClickMenuItem(object sender, ToolStripItemClickedEventArgs e)
 		{
-			if (mxb != null)
+			if (ImageDataMenu != null)
 			{
-				UserCtrlImageData ctrlUC = (UserCtrlImageData)mxb.Tag;
+				UserCtrlImageData ctrlUC = (UserCtrlImageData)ImageDataMenu.Tag;
 
 				string clickedItemType = e.ClickedItem.Name;
 
@@ -437,8 +437,8 @@ namespace EvviZo
 				}
 
 				// The menu is disposed after any item click, matched or not.
-				mxb.Dispose();
-				mxb = null;
+				ImageDataMenu.Dispose();
+				ImageDataMenu = null;
 			}
 		}
 
@@ -541,14 +541,14 @@ namespace EvviZo
 
 		private void OnWebBrowserMouseDown(object sender, EventArgs e)
 		{
-			mxh.Visible = !mxh.Visible;
-			mxh.BringToFront();
+			ImagePageBrowser.Visible = !ImagePageBrowser.Visible;
+			ImagePageBrowser.BringToFront();
 		}
 
 		private void OnWebBrowserDocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs e)
 		{
 			string displayText = ConstantData.HTML_Element_Tagname;
-			HtmlElementCollection elms = mxh.Document.GetElementsByTagName(displayText);
+			HtmlElementCollection elms = ImagePageBrowser.Document.GetElementsByTagName(displayText);
 			foreach (HtmlElement elm in elms)
 			{
 				// Detaching before attaching keeps exactly one handler per element when
@@ -557,7 +557,7 @@ namespace EvviZo
 				elm.Click += OnWebBrowserElementClick;
 			}
 
-			HtmlElement elm2 = mxh.Document.Body;
+			HtmlElement elm2 = ImagePageBrowser.Document.Body;
 			// Appends to any existing inline body style instead of replacing it.
 			elm2.Style += ConstantData.HTML_Background_Color_Transparent;
 		}
@@ -583,47 +583,47 @@ namespace EvviZo
 
 				// Keys are compared case-sensitively. A key matching none of the branches does
 				// nothing.
-				if (Operators.CompareString(eventKey, mxm, false) == 0)
+				if (Operators.CompareString(eventKey, SoapKind, false) == 0)
 				{
 					MovewebPageScrollEx(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxn, false) == 0)
+				else if (Operators.CompareString(eventKey, CommentKind, false) == 0)
 				{
 					MoveWebPageScroll(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxo, false) == 0)
+				else if (Operators.CompareString(eventKey, BloodExamKind, false) == 0)
 				{
 					UpdateImageJpgLoad(cmd, Conversions.ToInteger(value), RetrieveExaminationEvent());
 				}
-				else if (Operators.CompareString(eventKey, mxp, false) == 0)
+				else if (Operators.CompareString(eventKey, FilaExamKind, false) == 0)
 				{
 					MovejpgPageScrollEx(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxq, false) == 0)
+				else if (Operators.CompareString(eventKey, NekoExamKind, false) == 0)
 				{
 					MovejpgPageScroll(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxr, false) == 0)
+				else if (Operators.CompareString(eventKey, NyoExamKind, false) == 0)
 				{
 					ExecuteCreateXray(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxs, false) == 0)
+				else if (Operators.CompareString(eventKey, BenExamKind, false) == 0)
 				{
 					ExecuteWebKarte(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxt, false) == 0)
+				else if (Operators.CompareString(eventKey, VacKind, false) == 0)
 				{
 					ExecutePlanDisp(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxu, false) == 0)
+				else if (Operators.CompareString(eventKey, FilaKind, false) == 0)
 				{
 					ExecuteCeiteDisp(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxv, false) == 0)
+				else if (Operators.CompareString(eventKey, NomiKind, false) == 0)
 				{
 					ExecuteHoukaDisp(cmd, Conversions.ToInteger(value));
 				}
-				else if (Operators.CompareString(eventKey, mxw, false) == 0)
+				else if (Operators.CompareString(eventKey, KyokenKind, false) == 0)
 				{
 					ExecuteSaison(cmd, Conversions.ToInteger(value));
 				}
@@ -636,15 +636,15 @@ namespace EvviZo
 
 		private void OnPageTurnLeft(int pageIndex)
 		{
-			if (mxh == null)
+			if (ImagePageBrowser == null)
 				return;
 
-			if (!mxh.Visible)
+			if (!ImagePageBrowser.Visible)
 				return;
 
 			// The browser is hidden while the page file is rewritten. It is shown again even if
 			// building or writing the page fails.
-			mxh.Visible = false;
+			ImagePageBrowser.Visible = false;
 
 			try
 			{
@@ -654,18 +654,18 @@ namespace EvviZo
 				bodyText.Append(GetEntireImageAreaEnd());
 				// Overwrites the page file in Shift_JIS. The browser then reloads it by setting
 				// Url.
-				using (var sw = new System.IO.StreamWriter(myx, false, System.Text.Encoding.GetEncoding(ConstantData.Shift_JIS)))
+				using (var sw = new System.IO.StreamWriter(ImagePageFile, false, System.Text.Encoding.GetEncoding(ConstantData.Shift_JIS)))
 				{
 					sw.Write(bodyText.ToString());
 				}
 
-				mxh.Url = new Uri(myx);
+				ImagePageBrowser.Url = new Uri(ImagePageFile);
 			}
 			catch (Exception ex)
 			{
 				MessageBox.Show(MessageData.msgFailSearchImageJpg + ex.Message, MessageData.MsgCheckupResult, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 			}
-			mxh.Visible = true;
+			ImagePageBrowser.Visible = true;
 		}
 
 		private string GetHtmlResultKantaiImageTop()

@@ -18,13 +18,13 @@ namespace EvviZo
 		}
 
 		// FilariaExamEdit_Click, w9: the filaria exam's edit opens on its row of the pet's filaria
-		// exams (mvi), with the dialog's constructor for a saved exam
+		// exams (FilaExamTable), with the dialog's constructor for a saved exam
 		private void __n1df697c51d78b5ec8221f245(int p0)
 		{
-			System.Data.DataRow[] rows = mvi.Select(Texts.FilterFilaExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = FilaExamTable.Select(Texts.FilterFilaExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
-				using (DialogFilariaExamAdd dialog = new DialogFilariaExamAdd(mta.w, rows[0]))
+				using (DialogFilariaExamAdd dialog = new DialogFilariaExamAdd(CurrentKarte.w, rows[0]))
 				{
 					dialog.ShowDialog(this);
 				}
@@ -141,7 +141,7 @@ namespace EvviZo
 		// v, G, H, r
 		private void a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
 		{
-			// The label print of the record (mxk), as the other records' dispatchers have it.
+			// The label print of the record (LabelLink), as the other records' dispatchers have it.
 			switch (p0)
 			{
 				case ConsultTypeEnum.Vac:
@@ -411,7 +411,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ClearImageSelection");
 		}
 
-		// mzz_ItemClicked
+		// ImagePaneMenu_ItemClicked
 		private void copyPic(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.copyPic");
@@ -427,7 +427,7 @@ namespace EvviZo
 				adapter.Fill(table);
 			}
 			System.Data.DataRow row = table.Rows[0];
-			frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, row, Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ajkr()]), global::w.ac.pf, false) == 0);
+			frm_vac_edit = new EvviZo.DialogVaccineAddEdit(CurrentKarte, row, Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ajkr()]), global::w.ac.pf, false) == 0);
 			frm_vac_edit.ShowDialog(this);
 		}
 
@@ -806,7 +806,7 @@ namespace EvviZo
 			return wqv();
 		}
 
-		// mzz_ItemClicked
+		// ImagePaneMenu_ItemClicked
 		private void returnMail(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.returnMail");
@@ -842,14 +842,14 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ShowHistory");
 		}
 
-		// wW: the urine exam's edit opens on its row of the pet's urine exams (mvm), with the
+		// wW: the urine exam's edit opens on its row of the pet's urine exams (NyoExamTable), with the
 		// dialog's constructor for a saved exam
 		private void T(int p0)
 		{
-			System.Data.DataRow[] rows = mvm.Select(Texts.FilterNyoExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = NyoExamTable.Select(Texts.FilterNyoExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
-				using (DialogNyoExamAddEdit dialog = new DialogNyoExamAddEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]), mvn, rows[0]))
+				using (DialogNyoExamAddEdit dialog = new DialogNyoExamAddEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]), NyoExamItems, rows[0]))
 				{
 					dialog.ShowDialog(this);
 				}
@@ -859,7 +859,7 @@ namespace EvviZo
 		// frm_item_va_FormClosed, frm_selectday_va_FormClosed, DropDownVaccine_FormClosed
 		private void U(string p0)
 		{
-			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(mta, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
+			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(CurrentKarte, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
 			dialog.ShowDialog(this);
 		}
 
@@ -962,7 +962,7 @@ namespace EvviZo
 				connection.Open();
 				x(connection.CreateCommand());
 			}
-			System.Data.DataRow[] rows = mvi.Select((string)global::g.kk.anqv() + " = " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = FilaExamTable.Select((string)global::g.kk.anqv() + " = " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
 				object printType = rows[0][(string)global::g.kk.aher()];
@@ -983,7 +983,7 @@ namespace EvviZo
 			exportMemoKyoken(p0);
 		}
 
-		// wvt: the blood exam's link (mxk) goes where the other exams' go (ww, wg, w7, w8)
+		// wvt: the blood exam's link (LabelLink) goes where the other exams' go (ww, wg, w7, w8)
 		private void wD(int p0)
 		{
 			wvk((string)global::g.kk.anqq(), p0);
@@ -1013,7 +1013,7 @@ namespace EvviZo
 			exportConsultCertificateFilaria(p0);
 		}
 
-		// y: the SOAP's edit opens on its row of the day's SOAPs (myl, as wl finds it) and the
+		// y: the SOAP's edit opens on its row of the day's SOAPs (SoapTable, as wl finds it) and the
 		// day is read again once it is saved, as the SOAP entry does
 		private void wi(int p0)
 		{
@@ -1021,13 +1021,13 @@ namespace EvviZo
 			{
 				return;
 			}
-			System.Data.DataRow[] rows = myl.Select((string)global::g.kk.anox() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = SoapTable.Select((string)global::g.kk.anox() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
 				DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(rows[0]);
 				if (dialog.ShowDialog(this) == DialogResult.OK)
 				{
-					F(mta.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
+					F(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
 				}
 			}
 		}
@@ -1036,7 +1036,7 @@ namespace EvviZo
 		// are (LoadVaccineHistory)
 		private void willShowKyotuData()
 		{
-			mvc.Clear();
+			KyokenTable.Clear();
 			ReadKarteTable(W);
 		}
 

@@ -23,7 +23,7 @@ namespace EvviZo
 		/// <returns></returns>
 		private string createVaccinePrintHtml(int vvpCode, string rawContent)
 		{
-			DataRow[] dr = mup.Select((string)global::g.kk.anna() + Convert.ToString(vvpCode));
+			DataRow[] dr = VaccineTable.Select((string)global::g.kk.anna() + Convert.ToString(vvpCode));
 			// An unknown code yields an empty string, so the concatenating callers just skip that
 			// record.
 			if (dr.Length == 0) { return ""; }
@@ -104,25 +104,25 @@ namespace EvviZo
 
 			// Common items are replaced after the record-specific fields, using the same code that
 			// chose the row.
-			this.replaceCommonItems(ref rawContent, mxt, vvpCode);
+			this.replaceCommonItems(ref rawContent, VacKind, vvpCode);
 			return rawContent;
 		}
 
 		private void createVaccinePrint(string printTool, int vvpCode)
 		{
-			if (printTool == mxi)
+			if (printTool == CertificateLink)
 			{
 				vaccineCertificateSettingToolStripMenuItem1(vvpCode);
 			}
-			else if (printTool == mxk)
+			else if (printTool == LabelLink)
 			{
 				printVaccineLabel(vvpCode);
 			}
-			else if (printTool == mxj)
+			else if (printTool == EditLink)
 			{
 				exportConsultCertificate(vvpCode);
 			}
-			else if (printTool == mxl)
+			else if (printTool == DeleteLink)
 			{
 				exportMemo_VaccineV2(vvpCode);
 			}
@@ -136,13 +136,13 @@ namespace EvviZo
 				return;
 			}
 
-			// mut is cleared and given only this code, then the pet's vaccines are read again for
+			// selectedIdList is cleared and given only this code, then the pet's vaccines are read again for
 			// the lookup below.
-			mut.Clear();
-			mut.Add(vvpCode);
+			selectedIdList.Clear();
+			selectedIdList.Add(vvpCode);
 			LoadVaccineHistory();
 			// ===> 証明書発行メッセージを表示する
-			DataRow[] dr = mup.Select((string)global::g.kk.anna() + Convert.ToString(vvpCode));
+			DataRow[] dr = VaccineTable.Select((string)global::g.kk.anna() + Convert.ToString(vvpCode));
 			if (dr.Length > 0)
 			{
 				string strYMD = "";
@@ -255,7 +255,7 @@ namespace EvviZo
 		/// <returns></returns>
 		private string createFilariaPrintHtml(int phpCode, string rawContent)
 		{
-			DataRow[] dr = muu.Select((string)global::g.kk.anul() + Convert.ToString(phpCode));
+			DataRow[] dr = FilariaTable.Select((string)global::g.kk.anul() + Convert.ToString(phpCode));
 			if (dr.Length == 0) { return ""; }
 			DataRow dr1 = dr[0];
 			string strYMD = "";
@@ -275,25 +275,25 @@ namespace EvviZo
 			if (!keepExtraField)
 				rawContent = rawContent.Replace((string)global::g.kk.anuk(), "");
 
-			this.replaceCommonItems(ref rawContent, mxu, phpCode);
+			this.replaceCommonItems(ref rawContent, FilaKind, phpCode);
 			return rawContent;
 		}
 
 		private void createFilariaPrint(string printTool, int phpCode)
 		{
-			if (printTool == mxi)
+			if (printTool == CertificateLink)
 			{
 				filariaCertificateSettingToolStripMenuItem(phpCode);
 			}
-			else if (printTool == mxk)
+			else if (printTool == LabelLink)
 			{
 				printFilariaLabel(phpCode);
 			}
-			else if (printTool == mxj)
+			else if (printTool == EditLink)
 			{
 				exportConsultCertificateFilaria(phpCode);
 			}
-			else if (printTool == mxl)
+			else if (printTool == DeleteLink)
 			{
 				exportMemoFilaria(phpCode);
 			}
@@ -305,12 +305,12 @@ namespace EvviZo
 			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
-			// muz holds the current code; the pet's filaria records are read again for the lookup
+			// FilariaCode holds the current code; the pet's filaria records are read again for the lookup
 			// below.
-			muz = phpCode;
+			FilariaCode = phpCode;
 			LoadFilariaHistory();
 			// ===> 証明書発行メッセージを表示する
-			DataRow[] dr = muu.Select((string)global::g.kk.anul() + Convert.ToString(muz));
+			DataRow[] dr = FilariaTable.Select((string)global::g.kk.anul() + Convert.ToString(FilariaCode));
 			if (dr.Length > 0)
 			{
 				string strYMD = "";
@@ -411,7 +411,7 @@ namespace EvviZo
 		/// <returns></returns>
 		private string createNomiPrintHtml(int pinCode, string rawContent)
 		{
-			DataRow[] dr = mva.Select((string)global::g.kk.anug() + Convert.ToString(pinCode));
+			DataRow[] dr = NomiTable.Select((string)global::g.kk.anug() + Convert.ToString(pinCode));
 			if (dr.Length == 0) { return ""; }
 			DataRow dr1 = dr[0];
 			string strYMD = "";
@@ -427,25 +427,25 @@ namespace EvviZo
 			// flag decides.
 			rawContent = rawContent.Replace((string)global::g.kk.anuk(), "");
 
-			this.replaceCommonItems(ref rawContent, mxv, pinCode);
+			this.replaceCommonItems(ref rawContent, NomiKind, pinCode);
 			return rawContent;
 		}
 
 
 		/// <summary>
-		/// Flea records have no certificate-settings branch. An mxi request does nothing.
+		/// Flea records have no certificate-settings branch. A CertificateLink request does nothing.
 		/// </summary>
 		private void createNomiPrint(string printTool, int pinCode)
 		{
-			if (printTool == mxk)
+			if (printTool == LabelLink)
 			{
 				printNomiLabel(pinCode);
 			}
-			else if (printTool == mxj)
+			else if (printTool == EditLink)
 			{
 				exportConsultCertificateNomi(pinCode);
 			}
-			else if (printTool == mxl)
+			else if (printTool == DeleteLink)
 			{
 				exportMemoNomi(pinCode);
 			}
@@ -532,7 +532,7 @@ namespace EvviZo
 		/// <returns></returns>
 		private string createKyotuPrintHtml(int kyCode)
 		{
-			DataRow[] dr = mvc.Select((string)global::g.kk.anbb() + Convert.ToString(kyCode));
+			DataRow[] dr = KyokenTable.Select((string)global::g.kk.anbb() + Convert.ToString(kyCode));
 			if (dr.Length == 0) { return ""; }
 
 			string returnRaw = "";
@@ -580,25 +580,25 @@ namespace EvviZo
 			returnRaw = returnRaw.Replace((string)global::g.kk.anue(), strFlagText2);
 			returnRaw = returnRaw.Replace((string)global::g.kk.anuf(), strFlagText1);
 
-			this.replaceCommonItems(ref returnRaw, mxw, kyCode);
+			this.replaceCommonItems(ref returnRaw, KyokenKind, kyCode);
 			return returnRaw;
 		}
 
 		private void createKyotuPrint(string printTool, int kyCode)
 		{
-			if (printTool == mxi)
+			if (printTool == CertificateLink)
 			{
 				vaccineCertificateSettingToolStripMenuItem2(kyCode);
 			}
-			else if (printTool == mxk)
+			else if (printTool == LabelLink)
 			{
 				printKyotuLabel(kyCode);
 			}
-			else if (printTool == mxj)
+			else if (printTool == EditLink)
 			{
 				exportConsultCertificateKyoken(kyCode);
 			}
-			else if (printTool == mxl)
+			else if (printTool == DeleteLink)
 			{
 				exportMemoKyoken(kyCode);
 			}
@@ -610,17 +610,17 @@ namespace EvviZo
 			if (!global::w.EtcFunction.CheckLicense(true))
 				return;
 
-			// mvh holds the current code for willShowKyotuData and the lookup below.
-			mvh = kyCode;
+			// selectedKyokenId holds the current code for willShowKyotuData and the lookup below.
+			selectedKyokenId = kyCode;
 			willShowKyotuData();
 			// ===> 証明書発行メッセージを表示する
-			DataRow[] dr = mvc.Select((string)global::g.kk.anbb() + Convert.ToString(mvh));
+			DataRow[] dr = KyokenTable.Select((string)global::g.kk.anbb() + Convert.ToString(selectedKyokenId));
 			if (dr.Length > 0)
 			{
 				DataRow dr1 = dr[0];
-				// The dialog receives the whole row together with msz and mta, and it is disposed
+				// The dialog receives the whole row together with CurrentCustomer and CurrentKarte, and it is disposed
 				// after it closes.
-				using (FormPrintSettingCertificate dlg = new FormPrintSettingCertificate(FormPrintSettingCertificate.KYOKEN, msz, mta, dr1))
+				using (FormPrintSettingCertificate dlg = new FormPrintSettingCertificate(FormPrintSettingCertificate.KYOKEN, CurrentCustomer, CurrentKarte, dr1))
 				{
 					dlg.ShowDialog(this);
 				}
@@ -693,9 +693,9 @@ namespace EvviZo
 					if (_type == (string)global::g.kk.andl())
 					{
 						// The vaccine yes/no value is read before executeMemo runs, for
-						// updateMemoState afterwards. This assumes the row still exists in mup and
+						// updateMemoState afterwards. This assumes the row still exists in VaccineTable and
 						// its value is numeric. Otherwise indexing [0] or the conversion throws.
-						vvpYesNo = Conversions.ToInteger(Conversions.ToString(mup.Select((string)global::g.kk.anna() + Conversions.ToString(code))[0][(string)global::g.kk.anun()]));
+						vvpYesNo = Conversions.ToInteger(Conversions.ToString(VaccineTable.Select((string)global::g.kk.anna() + Conversions.ToString(code))[0][(string)global::g.kk.anun()]));
 					}
 					this.executeMemo(_type, code);
 					if (_type == (string)global::g.kk.andl())

@@ -43,7 +43,7 @@ namespace EvviZo
                     }
 
 
-                    var frm_nomi = new DialogNomiAddEdit(mta, selected_day, false);
+                    var frm_nomi = new DialogNomiAddEdit(CurrentKarte, selected_day, false);
                     frm_nomi.FormClosing += FormClosed_selectedDayNomi;
 
                     // フォームは非モーダルでなく、モーダルで表示する
@@ -62,7 +62,7 @@ namespace EvviZo
             query += " FROM ";
             query += World.TBL_NOMI;
             query += " WHERE ";
-            query += " gairai_id = " + Conversions.ToString(mta.w) + " " ;
+            query += " gairai_id = " + Conversions.ToString(CurrentKarte.w) + " " ;
             query += " ORDER BY ";
             // Sorted newest first, so row 0 is the latest consultation copied into the pet record.
             query += "consult_day DESC ";
@@ -105,7 +105,7 @@ namespace EvviZo
                 // The update date is written as text in the form yyyy/M/d, e.g. 2024/3/5 without
                 // leading zeros.
                 query += " , rec_recdate = '" + DateAndTime.Now.ToString("yyyy/M/d") + "' ";
-                query += " WHERE gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
 
                 cn.Open();
 
@@ -162,7 +162,7 @@ namespace EvviZo
         #region 項目別一覧
         private void LoadKyokenList()
         {
-            mvc.Clear();
+            KyokenTable.Clear();
             try
             {
                 string query;
@@ -174,12 +174,12 @@ namespace EvviZo
                 // The inner join hides entries that have no consultation history row for the same
                 // pet and day.
                 query += " AS h ON k.gairai_id = h.gairai_id AND k.consult_day = h.consult_day ";
-                query += " WHERE k.gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE k.gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
                 query += " ORDER BY k.consult_day DESC ";
                 var adapter = new SqlDataAdapter(query, World.ConnectionString);
-                // mvc was cleared first, so on error the grid stays empty rather than showing the
+                // KyokenTable was cleared first, so on error the grid stays empty rather than showing the
                 // previous pet's rows.
-                adapter.Fill(mvc);
+                adapter.Fill(KyokenTable);
             }
             catch (Exception ex)
             {
@@ -208,7 +208,7 @@ namespace EvviZo
             query += "* ";
             query += "FROM ";
             query += World.TBL_KYOKEN;
-            query += " WHERE gairai_id = " + Conversions.ToString(mta.w) + " ";
+            query += " WHERE gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
             // Row 0 is the latest day because of the descending order.
             query += " ORDER BY consult_day DESC ";
             var adapter = new SqlDataAdapter(query, World.ConnectionString);
@@ -236,7 +236,7 @@ namespace EvviZo
                 query += "UPDATE " + World.TBL_PETDATA;
                 query += " SET kyoken_day = @kyoken_day ";
                 query += " , rec_recdate = '" + DateAndTime.Now.ToString("yyyy/M/d") + "' ";
-                query += " WHERE gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
 
                 cn.Open();
 
@@ -261,7 +261,7 @@ namespace EvviZo
             query += "* ";
             query += "FROM ";
             query += World.TBL_KYOKEN;
-            query += " WHERE gairai_id = " + Conversions.ToString(mta.w) + " ";
+            query += " WHERE gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
             query += " ORDER BY consult_day DESC ";
             var adapter = new SqlDataAdapter(query, World.ConnectionString);
             var dt_helper = new DataTable();
@@ -284,7 +284,7 @@ namespace EvviZo
             msg_query.Append(" , kyoken_item1 = @item1 ");
             msg_query.Append(" , kyoken_item2 = @item2 ");
             msg_query.Append(" , kyoken_item3 = @item3 ");
-            msg_query.Append(" WHERE gairai_id = " + Conversions.ToString(mta.w));
+            msg_query.Append(" WHERE gairai_id = " + Conversions.ToString(CurrentKarte.w));
             msg_query.Append(" ");
 
             using (var cn = new SqlConnection(World.ConnectionString))
@@ -312,17 +312,17 @@ namespace EvviZo
             // The cell's normal content is drawn first so a button is only laid over it; Handled
             // is then set on every path so the grid does not draw the cell a second time.
             e.DrawCell();
-            if (e.Row != 0 && mvc != null && mvc.Rows.Count > 0)
+            if (e.Row != 0 && KyokenTable != null && KyokenTable.Rows.Count > 0)
             {
                 try
                 {
-                    // Grid row 0 is the header, so grid row N maps to data row N - 1 of mvc; this
+                    // Grid row 0 is the header, so grid row N maps to data row N - 1 of KyokenTable; this
                     // assumes exactly one fixed row.
-                    var row = mvc.Rows[e.Row - 1];
+                    var row = KyokenTable.Rows[e.Row - 1];
                     // A button is drawn only when the row's flag column allows it, so rows that
                     // cannot be deleted or edited show plain text in those columns.
-                    if ((e.Col == mve && Conversions.ToBoolean(row["削除可"]))
-                        || (e.Col == mvf && Conversions.ToBoolean(row["編集可"])))
+                    if ((e.Col == DeleteColumn && Conversions.ToBoolean(row["削除可"]))
+                        || (e.Col == EditColumn && Conversions.ToBoolean(row["編集可"])))
                     {
                         this.DrawButtonCell(e);
                     }
@@ -407,7 +407,7 @@ namespace EvviZo
             // kensa_exam has no duplicate check above and always goes straight to its dialog.
             if (Operators.CompareString(cs, "fila_exam", false) == 0)
             {
-                using (var frm_fila = new DialogFilariaExamAdd(mta.w, selected_day))
+                using (var frm_fila = new DialogFilariaExamAdd(CurrentKarte.w, selected_day))
                 {
                     frm_fila.FormClosing += FormClosing_FilariaExamAdd;
                     frm_fila.ShowDialog(this);
@@ -415,13 +415,13 @@ namespace EvviZo
             }
             else if (Operators.CompareString(cs, "neko_exam", false) == 0)
             {
-                frm_neko_exam_add = new DialogNekoExamAdd(mta.w, selected_day);
+                frm_neko_exam_add = new DialogNekoExamAdd(CurrentKarte.w, selected_day);
                 frm_neko_exam_add.FormClosing += NekoExamAdd_FormClosing;
                 frm_neko_exam_add.ShowDialog();
             }
             else if (Operators.CompareString(cs, "nyo_exam", false) == 0)
             {
-                var frm_nyo = new DialogNyoExamAddEdit(selected_day, mvn);
+                var frm_nyo = new DialogNyoExamAddEdit(selected_day, NyoExamItems);
                 frm_nyo.FormClosing += FormClosing_NyoExamAdd;
                 frm_nyo.ShowDialog(this);
             }
@@ -433,7 +433,7 @@ namespace EvviZo
             }
             else if (Operators.CompareString(cs, "kensa_exam", false) == 0)
             {
-                frm_kensa_addedit = new DialogKensaAddEdit(selected_day, mta);
+                frm_kensa_addedit = new DialogKensaAddEdit(selected_day, CurrentKarte);
                 frm_kensa_addedit.FormClosing += frm_kensa_addedit_FormClosing;
                 frm_kensa_addedit.ShowDialog(this);
                 // The notice is shown only when the dialog reports that it saved, not when it was
@@ -524,7 +524,7 @@ namespace EvviZo
         /// <summary>フィラリア検査の一覧</summary>
         private void LoadFilariaList()
         {
-            mvi.Clear();
+            FilaExamTable.Clear();
             try
             {
                 string query;
@@ -534,10 +534,10 @@ namespace EvviZo
                 // The join keeps only heartworm exams that have a consultation history row for the
                 // same day.
                 query += " AS f ON h.gairai_id = f.gairai_id AND h.consult_day = f.consult_day ";
-                query += " WHERE h.gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE h.gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
                 query += " ORDER BY h.consult_day DESC ";
                 var adapter = new SqlDataAdapter(query, World.ConnectionString);
-                adapter.Fill(mvi);
+                adapter.Fill(FilaExamTable);
             }
             catch (Exception)
             {
@@ -567,7 +567,7 @@ namespace EvviZo
                 query += " AS h INNER JOIN " + World.TBL_FILA_EXAM;
                 query += " AS f ON h.gairai_id = f.gairai_id AND h.consult_day = f.consult_day ";
                 // Row 0 after the descending sort gives the latest heartworm exam day.
-                query += " WHERE h.gairai_id = " + Conversions.ToString(mta.w);
+                query += " WHERE h.gairai_id = " + Conversions.ToString(CurrentKarte.w);
                 query += " ORDER BY h.consult_day DESC ";
                 using (var adapter = new SqlDataAdapter(query, World.ConnectionString))
                 {
@@ -589,7 +589,7 @@ namespace EvviZo
                 query += "UPDATE " + World.TBL_PETDATA;
                 query += " SET fila_day = @fila_day ";
                 query += " , rec_recdate = '" + DateAndTime.Now.ToString("yyyy/M/d") + "' ";
-                query += " WHERE gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
 
                 using (var cn = new SqlConnection(World.ConnectionString))
                 {
@@ -655,7 +655,7 @@ namespace EvviZo
         private void LoadNekoList()
         {
             // Cleared before loading so a failed query leaves an empty list instead of stale rows.
-            mvk.Clear();
+            NekoExamTable.Clear();
             try
             {
                 string query;
@@ -665,10 +665,10 @@ namespace EvviZo
                 query += World.TBL_NEKO_EXAM;
                 query += " AS n INNER JOIN " + World.TBL_CONSULT_HISTORY;
                 query += " AS h ON n.gairai_id = h.gairai_id AND n.consult_day = h.consult_day ";
-                query += " WHERE n.gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE n.gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
                 query += " ORDER BY n.consult_day DESC ";
                 var adapter = new SqlDataAdapter(query, World.ConnectionString);
-                adapter.Fill(mvk);
+                adapter.Fill(NekoExamTable);
             }
             catch (Exception ex)
             {
@@ -680,7 +680,7 @@ namespace EvviZo
         private void LoadNyoList()
         {
             // Cleared before loading, so when the error message appears the urine list is empty.
-            mvm.Clear();
+            NyoExamTable.Clear();
             try
             {
                 string query;
@@ -690,10 +690,10 @@ namespace EvviZo
                 query += World.TBL_CONSULT_HISTORY;
                 query += " AS h INNER JOIN " + World.TBL_NYO_EXAM;
                 query += " AS y ON h.gairai_id = y.gairai_id AND h.consult_day = y.consult_day ";
-                query += " WHERE h.gairai_id = " + Conversions.ToString(mta.w) + " ";
+                query += " WHERE h.gairai_id = " + Conversions.ToString(CurrentKarte.w) + " ";
                 query += " ORDER BY h.consult_day DESC ";
                 var adapter = new SqlDataAdapter(query, World.ConnectionString);
-                adapter.Fill(mvm);
+                adapter.Fill(NyoExamTable);
             }
             catch (Exception ex)
             {
@@ -722,14 +722,14 @@ namespace EvviZo
             if (Operators.CompareString(cur_tag, "", false) != 0)
             {
 
-                mvr.SetToolTip(lbl, cur_tag);
+                LabelTooltip.SetToolTip(lbl, cur_tag);
             }
             else
             {
                 // The tooltip is hidden before its text is cleared so an open popup does not
                 // linger with outdated text.
-                mvr.Hide();
-                this.mvr.SetToolTip(lbl, "");
+                LabelTooltip.Hide();
+                this.LabelTooltip.SetToolTip(lbl, "");
             }
         }
         /// <summary>ラベルのツールチップの取消</summary>
@@ -737,8 +737,8 @@ namespace EvviZo
         {
             // Leaving the label always clears its tooltip; it is set again only by
             // label_EnabledChanged.
-            mvr.Hide();
-            this.mvr.SetToolTip((Label)sender, "");
+            LabelTooltip.Hide();
+            this.LabelTooltip.SetToolTip((Label)sender, "");
         }
 
 

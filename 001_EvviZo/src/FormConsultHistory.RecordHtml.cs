@@ -28,7 +28,7 @@ namespace EvviZo
 			{
 				// A missing template row or column leaves the template empty instead of failing.
 				// The error is recorded and then cleared.
-				text = Conversions.ToString(this.mzl.Rows[0]["MAIN_COMMENT"]);
+				text = Conversions.ToString(this.TemplateTable.Rows[0]["MAIN_COMMENT"]);
 			}
 			catch (Exception ex)
 			{
@@ -64,7 +64,7 @@ namespace EvviZo
 		{
 			// Only the first matching row is used. No match contributes an empty string to the
 			// list output.
-			DataRow[] array = this.mwa.Select("HOSP_NO = " + Conversions.ToString(nSeq));
+			DataRow[] array = this.BloodExamTable.Select("HOSP_NO = " + Conversions.ToString(nSeq));
 			string result;
 			if (array.Length == 0)
 			{
@@ -90,7 +90,7 @@ namespace EvviZo
 				}
 				else
 				{
-					this.wq(ref sTemplate, this.mxo, nSeq);
+					this.wq(ref sTemplate, this.BloodExamKind, nSeq);
 				}
 				result = sTemplate;
 			}
@@ -160,7 +160,7 @@ namespace EvviZo
 
 		private string BuildCautionHtml(int nHospNo, bool bArrange)
 		{
-			DataRow[] array = this.mvk.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.NekoExamTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -171,7 +171,7 @@ namespace EvviZo
 				string text = "";
 				try
 				{
-					text = Conversions.ToString(this.mzl.Rows[0]["CAUTION"]);
+					text = Conversions.ToString(this.TemplateTable.Rows[0]["CAUTION"]);
 				}
 				catch (Exception ex)
 				{
@@ -226,7 +226,7 @@ namespace EvviZo
 				}
 				else
 				{
-					this.wq(ref text, this.mxq, nHospNo);
+					this.wq(ref text, this.NekoExamKind, nHospNo);
 				}
 				result = text;
 			}
@@ -239,7 +239,7 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				text = Conversions.ToString(this.mzl.Rows[0]["CAUTION"]);
+				text = Conversions.ToString(this.TemplateTable.Rows[0]["CAUTION"]);
 			}
 			catch (Exception ex)
 			{
@@ -259,7 +259,7 @@ namespace EvviZo
 					break;
 				}
 				int num6 = list[num3];
-				stringBuilder.Append(this.BuildExamHtml(num6, this.mxr, text, bArrange));
+				stringBuilder.Append(this.BuildExamHtml(num6, this.NyoExamKind, text, bArrange));
 				num3++;
 			}
 			string result = stringBuilder.ToString();
@@ -272,7 +272,7 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				text = Conversions.ToString(this.mzl.Rows[0]["CAUTION"]);
+				text = Conversions.ToString(this.TemplateTable.Rows[0]["CAUTION"]);
 			}
 			catch (Exception ex)
 			{
@@ -292,7 +292,7 @@ namespace EvviZo
 					break;
 				}
 				int num6 = list[num3];
-				stringBuilder.Append(this.BuildExamHtml(num6, this.mxs, text, bArrange));
+				stringBuilder.Append(this.BuildExamHtml(num6, this.BenExamKind, text, bArrange));
 				num3++;
 			}
 			string result = stringBuilder.ToString();
@@ -311,7 +311,7 @@ namespace EvviZo
 				string text = "";
 				try
 				{
-					text = Conversions.ToString(this.mzl.Rows[0]["ETC"]);
+					text = Conversions.ToString(this.TemplateTable.Rows[0]["ETC"]);
 				}
 				catch (Exception ex)
 				{
@@ -377,10 +377,10 @@ namespace EvviZo
 			string result;
 			// The template string itself chooses the exam type. An exam with no matching row
 			// returns empty before a or w runs.
-			if (Operators.CompareString(key, this.mxr, false) == 0)
+			if (Operators.CompareString(key, this.NyoExamKind, false) == 0)
 			{
 				value = "エンテロトキシン検査";
-				array = this.mvm.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+				array = this.NyoExamTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array.Length > 0)
 				{
 					object obj;
@@ -409,10 +409,10 @@ namespace EvviZo
 					return result;
 				}
 			}
-			else if (Operators.CompareString(key, this.mxs, false) == 0)
+			else if (Operators.CompareString(key, this.BenExamKind, false) == 0)
 			{
 				value = "外耳検査";
-				DataRow[] array2 = this.mvq.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+				DataRow[] array2 = this.BenExamTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array2.Length > 0)
 				{
 					object obj;
@@ -560,7 +560,7 @@ namespace EvviZo
 					string text = "";
 					try
 					{
-						text = Conversions.ToString(this.mzl.Rows[0]["STEROID_LIST"]);
+						text = Conversions.ToString(this.TemplateTable.Rows[0]["STEROID_LIST"]);
 					}
 					catch (Exception ex)
 					{
@@ -575,7 +575,7 @@ namespace EvviZo
 					string text2 = "";
 					try
 					{
-						text2 = Conversions.ToString(this.mzl.Rows[0]["STEROID_HISTORY_LIST"]);
+						text2 = Conversions.ToString(this.TemplateTable.Rows[0]["STEROID_HISTORY_LIST"]);
 					}
 					catch (Exception ex2)
 					{
@@ -634,7 +634,7 @@ namespace EvviZo
 
 		private string BuildAllergyVaccineHtml(int nHospNo, string stringSteroidHistory, bool bArrange)
 		{
-			DataRow[] array = this.mup.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.VaccineTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -755,7 +755,7 @@ namespace EvviZo
 					}
 					else
 					{
-						this.wq(ref stringSteroidHistory, this.mxt, nHospNo);
+						this.wq(ref stringSteroidHistory, this.VacKind, nHospNo);
 					}
 					result = stringSteroidHistory;
 				}
@@ -787,7 +787,7 @@ namespace EvviZo
 
 		private string BuildSteroidMedicineHtml(int nHospNo, string stringSteriod, bool bArrange)
 		{
-			DataRow[] array = this.muu.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.FilariaTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -832,7 +832,7 @@ namespace EvviZo
 					{
 						stringSteriod = stringSteriod.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
 					}
-					this.wq(ref stringSteriod, this.mxu, nHospNo);
+					this.wq(ref stringSteriod, this.FilaKind, nHospNo);
 				}
 				result = stringSteriod;
 			}
@@ -863,7 +863,7 @@ namespace EvviZo
 
 		private string BuildOintmentHtml(int nHospNo, string stringSteroidHistory, bool bArrange)
 		{
-			DataRow[] array = this.mva.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.NomiTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -906,7 +906,7 @@ namespace EvviZo
 					// Ointments always have the marker removed in this mode, whatever their
 					// side-effect notes say.
 					stringSteroidHistory = stringSteroidHistory.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
-					this.wq(ref stringSteroidHistory, this.mxv, nHospNo);
+					this.wq(ref stringSteroidHistory, this.NomiKind, nHospNo);
 				}
 				result = stringSteroidHistory;
 			}
@@ -915,7 +915,7 @@ namespace EvviZo
 
 		private string BuildImmunotherapyHtml(int nHospNo, bool bArrange)
 		{
-			DataRow[] array = this.mvc.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.KyokenTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -926,7 +926,7 @@ namespace EvviZo
 				string text = "";
 				try
 				{
-					text = Conversions.ToString(this.mzl.Rows[0]["TEMPLATE_IMMUNOTHERAPY"]);
+					text = Conversions.ToString(this.TemplateTable.Rows[0]["TEMPLATE_IMMUNOTHERAPY"]);
 				}
 				catch (Exception ex)
 				{
@@ -990,7 +990,7 @@ namespace EvviZo
 				}
 				else
 				{
-					this.wq(ref text, this.mxw, nHospNo);
+					this.wq(ref text, this.KyokenKind, nHospNo);
 				}
 				result = text;
 			}
@@ -999,7 +999,7 @@ namespace EvviZo
 
 		private string BuildOralAllergyHtml(int nHospNo)
 		{
-			DataRow[] array = this.myk.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.VitalTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -1034,9 +1034,9 @@ namespace EvviZo
 				this.wq(ref text, this.myy, nHospNo);
 				string value = "";
 				// A null COMMENT_ORAL_ALLE or COMMENT_SPEC_ALLE gives an empty string. The
-				// specific-allergy comment stays empty when myl has no row.
+				// specific-allergy comment stays empty when SoapTable has no row.
 				string text3 = Information.IsDBNull(array[0]["COMMENT_ORAL_ALLE"]) ? "" : Conversions.ToString(array[0]["COMMENT_ORAL_ALLE"]);
-				DataRow[] array2 = this.myl.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+				DataRow[] array2 = this.SoapTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array2.Length > 0)
 				{
 					value = Information.IsDBNull(array2[0]["COMMENT_SPEC_ALLE"]) ? "" : Conversions.ToString(array2[0]["COMMENT_SPEC_ALLE"]);

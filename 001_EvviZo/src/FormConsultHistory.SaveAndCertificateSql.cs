@@ -230,7 +230,7 @@ namespace EvviZo
 					selectedIdList.Clear();
 					selectedIdList.Add(num);
 					wsm();
-					DataRow[] array = dataTableB.Select(ResourceStrings.anna() + Conversions.ToString(num));
+					DataRow[] array = VaccineTable.Select(ResourceStrings.anna() + Conversions.ToString(num));
 					if (array.Length > 0)
 					{
 						if (Operators.CompareString(Conversions.ToString(array[0][ResourceStrings.ajkq()]), "", TextCompare: false) == 0)
@@ -362,7 +362,7 @@ namespace EvviZo
 			{
 				selectedKyokenId = intPrintTemplateID;
 				wpx();
-				DataRow[] array = dataTableE.Select(ResourceStrings.anbb() + Conversions.ToString(selectedKyokenId));
+				DataRow[] array = KyokenTable.Select(ResourceStrings.anbb() + Conversions.ToString(selectedKyokenId));
 				if (array.Length > 0)
 				{
 					if (Operators.CompareString(Conversions.ToString(array[0][ResourceStrings.anbm()]), "", TextCompare: false) == 0)
@@ -377,8 +377,8 @@ namespace EvviZo
 				}
 				FileUtility.xih("");
 				FileUtility.WriteTrace(ResourceStrings.aobh());
-				DataRow data_set_ = dataTableE.Select(ResourceStrings.anbb() + Conversions.ToString(selectedKyokenId))[0];
-				FormPrintSettingCertificate formPrintSettingCertificate = new FormPrintSettingCertificate(FormPrintSettingCertificate.KYOKEN, Settings, CurrentKarte, data_set_);
+				DataRow data_set_ = KyokenTable.Select(ResourceStrings.anbb() + Conversions.ToString(selectedKyokenId))[0];
+				FormPrintSettingCertificate formPrintSettingCertificate = new FormPrintSettingCertificate(FormPrintSettingCertificate.KYOKEN, CurrentCustomer, CurrentKarte, data_set_);
 				try
 				{
 					formPrintSettingCertificate.ShowDialog(this);

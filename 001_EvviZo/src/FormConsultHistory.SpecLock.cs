@@ -225,8 +225,8 @@ namespace EvviZo
          */
         private void LoadSpecData(int cid)
         {
-            this.nab = new DataTable();
-            this.nac = new DataTable();
+            this.SpecTable = new DataTable();
+            this.SpecDetailTable = new DataTable();
 
             try
             {
@@ -236,10 +236,10 @@ namespace EvviZo
                     //数値
                     SqlCommand cm = cn.CreateCommand();
                     cm.CommandText = (string)g.kk.ypv() + ac.TBL_SPEC + (string)g.kk.ypz() + Conversions.ToString(cid) + (string)g.kk.altf();
-                    this.nab.Load(cm.ExecuteReader());
+                    this.SpecTable.Load(cm.ExecuteReader());
                     //文字列
                     cm.CommandText = (string)g.kk.ypv() + ac.TBL_SPEC + (string)g.kk.aawl() + ac.TBL_SPEC_DETAIL + (string)g.kk.anha() + Conversions.ToString(cid) + (string)g.kk.altf();
-                    this.nac.Load(cm.ExecuteReader());
+                    this.SpecDetailTable.Load(cm.ExecuteReader());
                 }
             }
             catch (Exception ex)
@@ -270,7 +270,7 @@ namespace EvviZo
                     object cellValue = c1list[e.Row, e.Col];
                     string shots = (cellValue != null ? Conversions.ToString(cellValue) : "").Replace((string)g.kk.yzd(), "");
                     if (Versioned.IsNumeric(shots) && !(Conversions.ToInteger(shots) == 0))
-                        e.Style = c1list.Styles[naa];
+                        e.Style = c1list.Styles[NonZeroCountStyle];
                 }
             }
             catch (Exception)
@@ -299,14 +299,14 @@ namespace EvviZo
                     case 2:
                     case 3:
                     case 4:
-                        DataRow[] dr = this.nab.Select((string)g.kk.afpy() + Conversions.ToString(cid));
+                        DataRow[] dr = this.SpecTable.Select((string)g.kk.afpy() + Conversions.ToString(cid));
                         if (dr.Length > 0)
                         {
                             string mac = Conversions.ToString(dr[0][(string)g.kk.yxx()]);
                             if (!EtcFunction.a(mac, cid))
                             {
                                 EtcFunction.x();
-                                LoadSpecData(mta.w);
+                                LoadSpecData(CurrentKarte.w);
                                 DispRegDatetime();
 
                                 selectchange_db_sainomi(cid);
@@ -331,7 +331,7 @@ namespace EvviZo
         {
             try
             {
-                LoadSpecData(mta.w);
+                LoadSpecData(CurrentKarte.w);
                 DispRegDatetime();
 
                 selectchange_db_sainomi(specID);
@@ -404,7 +404,7 @@ namespace EvviZo
                 {
                     dbConnect.Open();
                     SqlCommand dbCommand = dbConnect.CreateCommand();
-                    dbCommand.CommandText = (string)g.kk.afpz() + ac.TBL_SPEC + (string)g.kk.aaqe() + msz.mf + (string)g.kk.aapp();
+                    dbCommand.CommandText = (string)g.kk.afpz() + ac.TBL_SPEC + (string)g.kk.aaqe() + CurrentCustomer.mf + (string)g.kk.aapp();
 
                     DataTable dt1 = new DataTable();
                     dt1.Load(dbCommand.ExecuteReader());
@@ -443,7 +443,7 @@ namespace EvviZo
                 {
                     irc = false;
 
-                    string Msg = (string)g.kk.aikh() + msz.mf + (string)g.kk.algs() + tmpLockName + (string)g.kk.algt() + tmpLockName + (string)g.kk.algu();
+                    string Msg = (string)g.kk.aikh() + CurrentCustomer.mf + (string)g.kk.algs() + tmpLockName + (string)g.kk.algt() + tmpLockName + (string)g.kk.algu();
 
                     MessageBox.Show(Msg, (string)g.kk.algv(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return irc;
@@ -550,7 +550,7 @@ namespace EvviZo
                     }
                     this.checkUpdateOrInsert(cm, vital);
                     this.checkUpdateOrInsertDetial(vital);
-                    this.LockCheckAnotherLock(r1, ref msz);
+                    this.LockCheckAnotherLock(r1, ref CurrentCustomer);
                 }
             }
             catch (Exception ex)

@@ -50,7 +50,7 @@ namespace EvviZo
                         DataTable dataTable = new DataTable();
                         try
                         {
-                            sqlCommand.CommandText = g.afpz() + global::w.ac.TBL_SPEC + g.aaqe() + SqlQuote(msz.mf) + g.aapp();
+                            sqlCommand.CommandText = g.afpz() + global::w.ac.TBL_SPEC + g.aaqe() + SqlQuote(CurrentCustomer.mf) + g.aapp();
                             dataTable.Load(sqlCommand.ExecuteReader());
                             if (dataTable.Rows.Count > 0)
                             {
@@ -95,7 +95,7 @@ namespace EvviZo
                         }
                         sqlCommand.Transaction = sqlConnection.BeginTransaction();
                         int specNumber = 1;
-                        sqlCommand.CommandText = g.aocx() + global::w.ac.TBL_SPEC + g.ypz() + Conversions.ToString(mta.w) + g.yyh();
+                        sqlCommand.CommandText = g.aocx() + global::w.ac.TBL_SPEC + g.ypz() + Conversions.ToString(CurrentKarte.w) + g.yyh();
                         DataTable specTable = new DataTable();
                         specTable.Load(sqlCommand.ExecuteReader());
                         if (specTable.Rows.Count > 0)
@@ -194,8 +194,8 @@ namespace EvviZo
                 {
                     try
                     {
-                        int recordId = mta.w;
-                        string recordKey = mta.aao;
+                        int recordId = CurrentKarte.w;
+                        string recordKey = CurrentKarte.aao;
                         afterText = global::w.EtcFunction.xid(specId);
                         global::w.EtcFunction.a(recordId, recordKey, specId, (string)g.aode(), (string)g.aodf(), (string)g.yvs(), beforeText, afterText, 0m);
                     }
@@ -258,31 +258,31 @@ namespace EvviZo
             stringBuilder.Append(g.zhn());
             stringBuilder.Append(g.alih());
             stringBuilder.Append(g.zfh());
-            stringBuilder.Append((string)g.zho() + g.zfi() + SqlQuote(msz.mf) + g.ydw());
+            stringBuilder.Append((string)g.zho() + g.zfi() + SqlQuote(CurrentCustomer.mf) + g.ydw());
             object quote = g.zfi();
-            string name = SqlQuote(msz.mh);
+            string name = SqlQuote(CurrentCustomer.mh);
             string suffix;
-            if (Operators.CompareString(msz.x, "", false) != 0)
+            if (Operators.CompareString(CurrentCustomer.x, "", false) != 0)
             {
-                suffix = g.xtr() + SqlQuote(msz.x);
+                suffix = g.xtr() + SqlQuote(CurrentCustomer.x);
             }
             else
             {
                 suffix = "";
             }
             stringBuilder.Append(quote + name + suffix + g.ydw());
-            stringBuilder.Append(g.ypo() + Conversions.ToString(mta.w));
-            stringBuilder.Append(g.zfi() + SqlQuote(mta.aao) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(mta.c) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(mta.Q) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(mta.O) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.y(mta.O)) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.rsy(mta.O)) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(mta.L) + g.ydw());
+            stringBuilder.Append(g.ypo() + Conversions.ToString(CurrentKarte.w));
+            stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.aao) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.c) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.Q) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.O) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.y(CurrentKarte.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.rsy(CurrentKarte.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.L) + g.ydw());
             stringBuilder.Append((string)g.zhs() + g.zhp() + g.zhq() + g.zhq() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq());
             stringBuilder.Append((string)g.zhp() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.aocs() + g.zhp() + g.zhp());
-            stringBuilder.Append((string)g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.zfi() + SqlQuote(mta.B) + g.ydw());
-            stringBuilder.Append(g.ypo() + Conversions.ToString(msz.mq) + "");
+            stringBuilder.Append((string)g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.zfi() + SqlQuote(CurrentKarte.B) + g.ydw());
+            stringBuilder.Append(g.ypo() + Conversions.ToString(CurrentCustomer.mq) + "");
             stringBuilder.Append(g.zfi() + SqlQuote(staffName) + g.ydw());
             DateTime now = DateAndTime.Now;
             stringBuilder.Append((string)g.aoct() + g.zhp() + g.zhs() + g.zfi() + now.ToString((string)g.alii()) + g.ydw() + g.zhr() + g.zhr() + g.zfi());

@@ -137,7 +137,7 @@ namespace EvviZo
 						}
 					}
 				}
-				if (this.mye != null && !this.mye.IsAlive)
+				if (this.LoadThread != null && !this.LoadThread.IsAlive)
 				{
 					view.PNL.Visible = false;
 				}
@@ -171,20 +171,20 @@ namespace EvviZo
 						int height;
 						if (ratio < 1.0)
 						{
-							width = this.nae;
+							width = this.ThumbnailWidth;
 							height = checked((int)Math.Round((double)width * ratio));
-							if (height > this.naf)
+							if (height > this.ThumbnailHeight)
 							{
-								width = checked((int)Math.Round((double)width * ((double)this.naf / (double)height)));
-								height = checked((int)Math.Round((double)height * ((double)this.naf / (double)height)));
+								width = checked((int)Math.Round((double)width * ((double)this.ThumbnailHeight / (double)height)));
+								height = checked((int)Math.Round((double)height * ((double)this.ThumbnailHeight / (double)height)));
 							}
 						}
 						else
 						{
-							height = this.naf;
+							height = this.ThumbnailHeight;
 							width = checked((int)Math.Round((double)height / ratio));
 						}
-						System.Drawing.Bitmap canvas = new System.Drawing.Bitmap(this.nae, this.naf);
+						System.Drawing.Bitmap canvas = new System.Drawing.Bitmap(this.ThumbnailWidth, this.ThumbnailHeight);
 						try
 						{
 							System.Drawing.Graphics graphics = System.Drawing.Graphics.FromImage(canvas);
@@ -193,8 +193,8 @@ namespace EvviZo
 								System.Drawing.Image thumbnail = source.GetThumbnailImage(width, height, new System.Drawing.Image.GetThumbnailImageAbort(this.wrj), System.IntPtr.Zero);
 								try
 								{
-									int left = checked((int)Math.Round((double)(this.nae - width) / 2.0));
-									int top = checked((int)Math.Round((double)(this.naf - height) / 2.0));
+									int left = checked((int)Math.Round((double)(this.ThumbnailWidth - width) / 2.0));
+									int top = checked((int)Math.Round((double)(this.ThumbnailHeight - height) / 2.0));
 									graphics.DrawImage(thumbnail, left, top, thumbnail.Width, thumbnail.Height);
 									thumbnail.Dispose();
 								}
@@ -260,14 +260,14 @@ namespace EvviZo
 				global::w.ShellThumbnail movie = new global::w.ShellThumbnail();
 				try
 				{
-					System.Drawing.Bitmap canvas = new System.Drawing.Bitmap(this.nae, this.naf);
+					System.Drawing.Bitmap canvas = new System.Drawing.Bitmap(this.ThumbnailWidth, this.ThumbnailHeight);
 					try
 					{
 						System.Drawing.Graphics graphics = System.Drawing.Graphics.FromImage(canvas);
 						try
 						{
 							int left = 0;
-							System.Drawing.Size size = new System.Drawing.Size(this.nae, this.naf);
+							System.Drawing.Size size = new System.Drawing.Size(this.ThumbnailWidth, this.ThumbnailHeight);
 							System.Drawing.Image frame = movie.GetThumbnailImage(path, size);
 							try
 							{
@@ -322,7 +322,7 @@ namespace EvviZo
 			System.Drawing.Bitmap result = null;
 			try
 			{
-				byte[] imageBytes = this.a(row, this.nae, this.naf);
+				byte[] imageBytes = this.a(row, this.ThumbnailWidth, this.ThumbnailHeight);
 				System.Drawing.Image image = (System.Drawing.Image)new System.Drawing.ImageConverter().ConvertFrom(imageBytes);
 				try
 				{
@@ -348,7 +348,7 @@ namespace EvviZo
 		private void nbt(object sender, System.EventArgs e)
 		{
 			this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-			global::w.EtcFunction.StartLinkedApp(this.mta.w);
+			global::w.EtcFunction.StartLinkedApp(this.CurrentKarte.w);
 			this.Cursor = System.Windows.Forms.Cursors.Default;
 		}
 
@@ -373,7 +373,7 @@ namespace EvviZo
 				try
 				{
 					connection.Open();
-					System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand((string)global::g.kk.yxz() + global::w.ac.P + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.yqa(), connection);
+					System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand((string)global::g.kk.yxz() + global::w.ac.P + (string)global::g.kk.ypz() + Conversions.ToString(this.CurrentKarte.w) + (string)global::g.kk.yqa(), connection);
 					try
 					{
 						if (Conversions.ToInteger(command.ExecuteScalar()) > 0)
@@ -407,7 +407,7 @@ namespace EvviZo
 				{
 					connection.Open();
 					System.Data.DataTable current = new System.Data.DataTable();
-					System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand((string)global::g.kk.ancq() + global::w.ac.P + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.yqa(), connection);
+					System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand((string)global::g.kk.ancq() + global::w.ac.P + (string)global::g.kk.ypz() + Conversions.ToString(this.CurrentKarte.w) + (string)global::g.kk.yqa(), connection);
 					try
 					{
 						current.Load(command.ExecuteReader());
@@ -445,7 +445,7 @@ namespace EvviZo
 					}
 				}
 			}
-			DialogEkartePsCaution dialog = new DialogEkartePsCaution(this.mta.w, historyRow);
+			DialogEkartePsCaution dialog = new DialogEkartePsCaution(this.CurrentKarte.w, historyRow);
 			if (dialog.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
 			{
 				this.wtk();
@@ -462,7 +462,7 @@ namespace EvviZo
 				{
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
-					command.CommandText = (string)global::g.kk.ypv() + global::w.ac.P + (string)global::g.kk.ypz() + Conversions.ToString(this.mta.w) + (string)global::g.kk.yqa();
+					command.CommandText = (string)global::g.kk.ypv() + global::w.ac.P + (string)global::g.kk.ypz() + Conversions.ToString(this.CurrentKarte.w) + (string)global::g.kk.yqa();
 					System.Data.DataTable table = new System.Data.DataTable();
 					table.Load(command.ExecuteReader());
 					if (table.Rows.Count > 0)
@@ -488,10 +488,10 @@ namespace EvviZo
 
 		private void wtw()
 		{
-			this.nah = new C1SuperTooltip();
-			this.nah.AutomaticDelay = 100;
-			this.nah.AutoPopDelay = 7000;
-			this.nah.Font = new System.Drawing.Font((string)global::g.kk.xmq(), 8f, System.Drawing.FontStyle.Regular);
+			this.ThumbnailTooltip = new C1SuperTooltip();
+			this.ThumbnailTooltip.AutomaticDelay = 100;
+			this.ThumbnailTooltip.AutoPopDelay = 7000;
+			this.ThumbnailTooltip.Font = new System.Drawing.Font((string)global::g.kk.xmq(), 8f, System.Drawing.FontStyle.Regular);
 		}
 
 		private void nby(object sender, System.EventArgs e)
@@ -523,17 +523,17 @@ namespace EvviZo
 					index = checked(index + 1);
 				}
 				html = html + (string)global::g.kk.zap();
-				this.nah.SetToolTip(control, html);
+				this.ThumbnailTooltip.SetToolTip(control, html);
 			}
 			else
 			{
-				this.nah.Hide();
+				this.ThumbnailTooltip.Hide();
 			}
 		}
 
 		private void nbz(object sender, System.EventArgs e)
 		{
-			this.nah.Hide();
+			this.ThumbnailTooltip.Hide();
 		}
 
 		private void wq(object sender, C1.C1Report.ReportEventArgs e)
@@ -557,8 +557,8 @@ namespace EvviZo
 				sql.Append((string)global::g.kk.amza());
 				sql.Append((string)global::g.kk.amzb());
 				sql.Append((string)global::g.kk.zfh());
-				sql.Append(this.mta.w);
-				string staffText = (Conversions.ToString(this.mta.aao) ?? "").Replace("'", "''");
+				sql.Append(this.CurrentKarte.w);
+				string staffText = (Conversions.ToString(this.CurrentKarte.aao) ?? "").Replace("'", "''");
 				string consultText = (consultId ?? "").Replace("'", "''");
 				sql.Append((string)global::g.kk.zfi() + staffText + (string)global::g.kk.ydw());
 				sql.Append((string)global::g.kk.zfi() + consultText + (string)global::g.kk.ydw());
@@ -605,7 +605,7 @@ namespace EvviZo
 				sql.Append((string)global::g.kk.amys());
 				sql.Append((string)global::g.kk.zfh());
 				sql.Append(id);
-				sql.Append((string)global::g.kk.ypo() + Conversions.ToString(this.mta.w));
+				sql.Append((string)global::g.kk.ypo() + Conversions.ToString(this.CurrentKarte.w));
 				string codeText;
 				if (code != -1)
 				{
@@ -656,7 +656,7 @@ namespace EvviZo
 				sql.Append((string)global::g.kk.amyf());
 				sql.Append((string)global::g.kk.zfh());
 				sql.Append(Conversions.ToString(id));
-				sql.Append((string)global::g.kk.ypo() + Conversions.ToString(this.mta.w));
+				sql.Append((string)global::g.kk.ypo() + Conversions.ToString(this.CurrentKarte.w));
 				string codeText;
 				if (code != -1)
 				{
@@ -734,7 +734,7 @@ namespace EvviZo
 				sql.Append((string)global::g.kk.amxp());
 				sql.Append((string)global::g.kk.zfh());
 				sql.Append(Conversions.ToString(id));
-				sql.Append((string)global::g.kk.ypo() + Conversions.ToString(this.mta.w));
+				sql.Append((string)global::g.kk.ypo() + Conversions.ToString(this.CurrentKarte.w));
 				sql.Append((string)global::g.kk.zfi() + comment + (string)global::g.kk.ydw());
 				sql.Append((string)global::g.kk.zfi() + now.ToString((string)global::g.kk.zfl()) + (string)global::g.kk.ydw());
 				sql.Append((string)global::g.kk.ytg());

@@ -38,7 +38,7 @@ namespace EvviZo
 
 				sb.Append("'").Append("");
 				sb.Append("'").Append(", ");
-				sb.Append(Conversions.ToString(Ident) + (string)global::g.kk.ypo() + Conversions.ToString(mta.w));
+				sb.Append(Conversions.ToString(Ident) + (string)global::g.kk.ypo() + Conversions.ToString(CurrentKarte.w));
 				sb.Append((string)global::g.kk.zfi() + ds.date + (string)global::g.kk.ydw());
 				sb.Append((string)global::g.kk.ypo() + ((decimal.Compare(vbw, 0m) != 0) ? vbw.ToString((string)global::g.kk.yfx()) : ((string)global::g.kk.absg())));
 				sb.Append((string)global::g.kk.ypo() + ((decimal.Compare(vbt, 0m) != 0) ? vbt.ToString((string)global::g.kk.yfx()) : ((string)global::g.kk.absg())));
@@ -101,7 +101,7 @@ namespace EvviZo
 				sb.Append((string)global::g.kk.amys());
 				sb.Append((string)global::g.kk.zfh());
 				sb.Append(Ident);
-                sb.Append((string)global::g.kk.ypo() + Conversions.ToString(mta.w));
+                sb.Append((string)global::g.kk.ypo() + Conversions.ToString(CurrentKarte.w));
                 sb.Append((string)global::g.kk.ypo() + ((hosId != -1) ? Conversions.ToString(hosId) : ((string)global::g.kk.absg())));
 				sb.Append((string)global::g.kk.zfi() + now.ToString((string)global::g.kk.agir()) + (string)global::g.kk.ydw());
 				sb.Append((string)global::g.kk.zhq());
@@ -155,7 +155,7 @@ namespace EvviZo
 						string fac = "";
 						if (global::w.EtcFunction.a(Ident, pid, orgCid, ref fac))
 						{
-							DialogEkarteLock dialogEkarteLock = new DialogEkarteLock(fac, this.mta.c);
+							DialogEkarteLock dialogEkarteLock = new DialogEkarteLock(fac, this.CurrentKarte.c);
 							dialogEkarteLock.ShowDialog(this);
 							if (dialogEkarteLock.but)
 							{
@@ -372,7 +372,7 @@ namespace EvviZo
 							}
 						}
 					}
-					if (this.mye != null && !this.mye.IsAlive)
+					if (this.LoadThread != null && !this.LoadThread.IsAlive)
 					{
 						fd.PNL.Visible = false;
 					}
@@ -513,7 +513,7 @@ namespace EvviZo
 								}
 							}
 						}
-						if (this.mye != null && !this.mye.IsAlive)
+						if (this.LoadThread != null && !this.LoadThread.IsAlive)
 						{
 							fd.PNL.Visible = false;
 						}

@@ -10,7 +10,7 @@ namespace EvviZo {
         /// </summary>
         private void a(ref global::System.String text, global::System.String sourceTag, global::System.Int32 id) {
             // Inserts the type tag, the source tag and the id before each of four headings. The
-            // tag text is built the same way each time; only the type field (mxi, mxk, mxj or mxl)
+            // tag text is built the same way each time; only the type field (CertificateLink, LabelLink, EditLink or DeleteLink)
             // differs.
             global::System.String marker = (string)global::g.kk.ansu();
             global::System.Int32 position = text.IndexOf((string)global::g.kk.abtx());
@@ -21,7 +21,7 @@ namespace EvviZo {
                 // nearest marker before it. If no marker precedes the heading, LastIndexOf returns
                 // -1 and insertAt becomes marker.Length - 1, not the start of the text.
                 global::System.Int32 insertAt = text.LastIndexOf(marker, position) + marker.Length;
-                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.mxi + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
+                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.CertificateLink + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
             }
             // Each search runs on the text already changed by the earlier inserts. That keeps the
             // positions right, but reordering these blocks changes which heading is found first
@@ -29,17 +29,17 @@ namespace EvviZo {
             position = text.IndexOf((string)global::g.kk.abtz());
             if (position > 0) {
                 global::System.Int32 insertAt = text.LastIndexOf(marker, position) + marker.Length;
-                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.mxk + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
+                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.LabelLink + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
             }
             position = text.IndexOf((string)global::g.kk.abub());
             if (position > 0) {
                 global::System.Int32 insertAt = text.LastIndexOf(marker, position) + marker.Length;
-                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.mxj + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
+                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.EditLink + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
             }
             position = text.IndexOf((string)global::g.kk.abud());
             if (position > 0) {
                 global::System.Int32 insertAt = text.LastIndexOf(marker, position) + marker.Length;
-                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.mxl + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
+                text = text.Insert(insertAt, (string)global::g.kk.anwl() + this.DeleteLink + (string)global::g.kk.aazi() + sourceTag + (string)global::g.kk.aazi() + Conversions.ToString(id) + (string)global::g.kk.xua());
             }
         }
         
@@ -60,7 +60,7 @@ namespace EvviZo {
             global::System.Int32 historyId = Conversions.ToInteger(row[(string)global::g.kk.ahax()]);
             // Tags are inserted before the placeholders are replaced, so the headings are found in
             // the bare template and not in user text put in later.
-            this.a(ref format, this.mxm, historyId);
+            this.a(ref format, this.SoapKind, historyId);
             global::System.String time = (string)global::g.kk.zqj();
             if (!Information.IsDBNull(row[(string)global::g.kk.anfx()])) {
                 global::System.String stamp = Conversions.ToString(row[(string)global::g.kk.anfx()]);
@@ -183,7 +183,7 @@ namespace EvviZo {
         }
         
         private void wux(global::System.String tag, global::System.Int32 id) {
-            if (Operators.CompareString(tag, this.mxj, false) == 0) {
+            if (Operators.CompareString(tag, this.EditLink, false) == 0) {
                 this.EditVitalSign(id);
             }
         }
@@ -197,7 +197,7 @@ namespace EvviZo {
             }
             // The filter string is built by concatenating historyId directly. Because the id is an
             // Int32, only a number can appear in it.
-            global::System.Data.DataRow[] rows = this.myk.Select((string)global::g.kk.amzx() + Conversions.ToString(historyId));
+            global::System.Data.DataRow[] rows = this.VitalTable.Select((string)global::g.kk.amzx() + Conversions.ToString(historyId));
             if (rows.Length == 0) {
                 // If the record is gone from the local table, the user is told and the view is
                 // rebuilt by wsh before returning.
@@ -320,7 +320,7 @@ namespace EvviZo {
                 if (formatAdapter != null) ((global::System.IDisposable)(formatAdapter)).Dispose();
             }
             format = this.wvf(format);
-            this.a(ref format, this.mxn, examId);
+            this.a(ref format, this.CommentKind, examId);
             global::System.Data.DataRow row = comments.Rows[0];
             global::System.String item1 = Conversions.ToString(row[(string)global::g.kk.anru()]);
             global::System.String item2;
@@ -365,10 +365,10 @@ namespace EvviZo {
         }
         
         private void wuz(global::System.String tag, global::System.Int32 id) {
-            if (Operators.CompareString(tag, this.mxj, false) == 0) {
+            if (Operators.CompareString(tag, this.EditLink, false) == 0) {
                 this.i(id);
             }
-            else if (Operators.CompareString(tag, this.mxl, false) == 0) {
+            else if (Operators.CompareString(tag, this.DeleteLink, false) == 0) {
                 this.l(id);
             }
         }
@@ -519,7 +519,7 @@ namespace EvviZo {
             format = format.Replace((string)global::g.kk.anvv(), items);
             // Tagging happens after the items are substituted. Heading text inside the item values
             // could therefore also receive a tag.
-            this.a(ref format, this.mxo, bloodExamId);
+            this.a(ref format, this.BloodExamKind, bloodExamId);
             return format;
         }
         
@@ -528,16 +528,16 @@ namespace EvviZo {
         /// editor, and unknown tags do nothing.
         /// </summary>
         private void wuk(global::System.String tag, global::System.Int32 id, global::System.String text) {
-            if (Operators.CompareString(tag, this.mxi, false) == 0) {
+            if (Operators.CompareString(tag, this.CertificateLink, false) == 0) {
                 this.u(id);
             }
-            else if (Operators.CompareString(tag, this.mxk, false) == 0) {
+            else if (Operators.CompareString(tag, this.LabelLink, false) == 0) {
                 this.m(id);
             }
-            else if (Operators.CompareString(tag, this.mxj, false) == 0) {
+            else if (Operators.CompareString(tag, this.EditLink, false) == 0) {
                 this.c(id, text);
             }
-            else if (Operators.CompareString(tag, this.mxl, false) == 0) {
+            else if (Operators.CompareString(tag, this.DeleteLink, false) == 0) {
                 this.P(id);
             }
         }
@@ -573,7 +573,7 @@ namespace EvviZo {
                 this.wsh();
             }
             else {
-                DialogKensaAddEdit dialog = new DialogKensaAddEdit(text, this.mta, id);
+                DialogKensaAddEdit dialog = new DialogKensaAddEdit(text, this.CurrentKarte, id);
                 dialog.FormClosing += new global::System.Windows.Forms.FormClosingEventHandler(this.frm_kensa_addedit_FormClosing);
                 dialog.ShowDialog();
                 // The notice is shown only when the dialog reports an edit. A plain close or

@@ -525,12 +525,12 @@ namespace EvviZo
             section.Fields[(string)kk.aoyp()].Text = text3;
             section.Fields[(string)kk.aoyq()].Text = text4;
             section.Fields[(string)kk.aoyr()].Text = text5;
-            // Each entry of mvn fills the numbered field set with suffix i + 1. For example,
-            // mvn[0] fills the fields ending in "1" and mvn[2] fills those ending in "3". The
-            // template needs numbered fields for every index up to mvn.Count. If mvn is empty, no
+            // Each entry of NyoExamItems fills the numbered field set with suffix i + 1. For example,
+            // NyoExamItems[0] fills the fields ending in "1" and NyoExamItems[2] fills those ending in "3". The
+            // template needs numbered fields for every index up to NyoExamItems.Count. If NyoExamItems is empty, no
             // slot is touched.
             int startIndex = 0;
-            int endIndex = mvn.Count - 1;
+            int endIndex = NyoExamItems.Count - 1;
             for (int i = startIndex; i <= endIndex; i++)
             {
                 // Every slot's value field first gets the default width of 750 and RightBottom
@@ -538,7 +538,7 @@ namespace EvviZo
                 // no branch keeps these defaults and whatever text the template holds.
                 section.Fields[(string)kk.aoys() + Conversions.ToString(i + 1)].Width = 750;
                 section.Fields[(string)kk.aoys() + Conversions.ToString(i + 1)].Align = FieldAlignEnum.RightBottom;
-                string itemName = mvn[i];
+                string itemName = NyoExamItems[i];
                 // Item names are matched exactly, in binary and case-sensitive form. A name
                 // matching more than one constant takes only the first branch.
                 if (Operators.CompareString(itemName, (string)kk.aalk(), false) == 0)

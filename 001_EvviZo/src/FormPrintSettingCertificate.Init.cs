@@ -1639,7 +1639,7 @@ namespace EvviZo
 		/// are the karte's own.
 		/// </summary>
 		internal FormPrintSettingCertificate(int job_title, string strDir, bool flg_injection_no)
-			: this(job_title, strDir, "", flg_injection_no, global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.Settings, global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta)
+			: this(job_title, strDir, "", flg_injection_no, global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentCustomer, global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentKarte)
 		{
 		}
 

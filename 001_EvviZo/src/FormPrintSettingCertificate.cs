@@ -2384,7 +2384,7 @@ namespace EvviZo
 		/// </summary>
 		private void SetBirthText(Label lbl)
 		{
-			string birth = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta.F;
+			string birth = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentKarte.F;
 			if (Operators.CompareString(birth, "", false) != 0)
 			{
 				string[] parts = Strings.Split(birth, (string)global::g.kk.xpw(), -1, CompareMethod.Binary);
@@ -2443,7 +2443,7 @@ namespace EvviZo
 		/// </summary>
 		private void SetAgeText(Label lbl)
 		{
-			string birth = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.mta.F;
+			string birth = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.CurrentKarte.F;
 			if (Operators.CompareString(birth, "", false) != 0)
 			{
 				string[] parts = Strings.Split(birth, (string)global::g.kk.xpw(), -1, CompareMethod.Binary);

@@ -112,7 +112,7 @@ namespace EvviZo.Tests.Jobs
 		public void UrineCertificateShowsTheAgeAndStopsAtItsSettings()
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();
-			Reflect.Set(Reflect.Get(karte, "mta"), "F", "2020/04/10");
+			Reflect.Set(Reflect.Get(karte, "CurrentKarte"), "F", "2020/04/10");
 			DialogPrintSettingCertiNyoBen dialog = new DialogPrintSettingCertiNyoBen(0, 31);
 			string age = null;
 			Exception preview = null, print = null;

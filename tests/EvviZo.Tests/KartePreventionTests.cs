@@ -19,7 +19,7 @@ namespace EvviZo.Tests.Jobs
 			FormConsultHistory karte = main.childFormConsultHistory;
 			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.PetRecord"), true);
 			Reflect.Set(pet, "w", 7);
-			Reflect.Set(karte, "mta", pet);
+			Reflect.Set(karte, "CurrentKarte", pet);
 			return karte;
 		}
 
@@ -183,7 +183,7 @@ namespace EvviZo.Tests.Jobs
 		public void BloodExamEnteredIsSavedOnItsDay()
 		{
 			FormConsultHistory karte = OpenKarte();
-			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", karte.mta);
+			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", karte.CurrentKarte);
 			dialog.is_registered = true;
 			dialog.kensadata.kensa_date = "2027/02/10";
 
@@ -197,7 +197,7 @@ namespace EvviZo.Tests.Jobs
 		public void BloodExamAddedReturnsToTheKarte()
 		{
 			FormConsultHistory karte = OpenKarte();
-			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", karte.mta);
+			DialogKensaAddEdit dialog = new DialogKensaAddEdit("2027/02/10", karte.CurrentKarte);
 			dialog.FormClosing += karte.frm_kensa_addedit_FormClosing;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, dialog.btn_add.PerformClick, out List<Form> seen);
 
@@ -225,7 +225,7 @@ namespace EvviZo.Tests.Jobs
 		public void FleaEnteredIsSavedOnItsDay()
 		{
 			FormConsultHistory karte = OpenKarte();
-			DialogNomiAddEdit dialog = new DialogNomiAddEdit(karte.mta, "2027/02/10", false);
+			DialogNomiAddEdit dialog = new DialogNomiAddEdit(karte.CurrentKarte, "2027/02/10", false);
 			dialog.FormClosing += (s, e) => Reflect.Call(karte, "FormClosed_selectedDayNomi", s, e);
 			bool keptWithoutMedicine = false;
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () =>
@@ -245,10 +245,10 @@ namespace EvviZo.Tests.Jobs
 		// setting, consult certificate, memo) ask for the licence first; refused, no dialog of theirs
 		// opens.
 		[Theory]
-		[InlineData("mxi", "mxt")]
-		[InlineData("mxj", "mxt")]
-		[InlineData("mxi", "mxu")]
-		[InlineData("mxl", "mxu")]
+		[InlineData("CertificateLink", "VacKind")]
+		[InlineData("EditLink", "VacKind")]
+		[InlineData("CertificateLink", "FilaKind")]
+		[InlineData("DeleteLink", "FilaKind")]
 		public void VaccineAndFilariaLinksAskForTheLicence(string link, string kind)
 		{
 			FormConsultHistory karte = OpenKarte();

@@ -39,7 +39,7 @@ namespace EvviZo.Tests.Jobs
 		// own field names as stand-ins. Returns the forms the click opened.
 		internal static List<Form> ClickLink(FormConsultHistory karte, string link, string kind, int id)
 		{
-			string[] names = "mxi mxj mxk mxl mxm mxn mxo mxp mxq mxr mxs mxt mxu mxv mxw".Split(' ');
+			string[] names = "CertificateLink EditLink LabelLink DeleteLink SoapKind CommentKind BloodExamKind FilaExamKind NekoExamKind NyoExamKind BenExamKind VacKind FilaKind NomiKind KyokenKind".Split(' ');
 			string separator = (string)typeof(MDIParentStart).Assembly.GetType("g.kk").GetMethod("aazi", Reflect.Any).Invoke(null, null);
 			object element = Activator.CreateInstance(typeof(HtmlElement), Reflect.Any, null, new object[] { null, null, new PageElement(link + separator + kind + separator + id).GetTransparentProxy() }, null);
 			using (ModalCloser closer = new ModalCloser())
@@ -57,17 +57,17 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// The certificate settings of the filaria and blood exams (mxi), the edits of the urine exam, the
-		// blood exam, the comment and the SOAP (mxj) and the comment's delete (mxl), each through its kind's
+		// The certificate settings of the filaria and blood exams (CertificateLink), the edits of the urine exam, the
+		// blood exam, the comment and the SOAP (EditLink) and the comment's delete (DeleteLink), each through its kind's
 		// dispatcher.
 		[Theory]
-		[InlineData("mxi", "mxp")]
-		[InlineData("mxj", "mxr")]
-		[InlineData("mxj", "mxo")]
-		[InlineData("mxi", "mxo")]
-		[InlineData("mxl", "mxn")]
-		[InlineData("mxj", "mxn")]
-		[InlineData("mxj", "mxm")]
+		[InlineData("CertificateLink", "FilaExamKind")]
+		[InlineData("EditLink", "NyoExamKind")]
+		[InlineData("EditLink", "BloodExamKind")]
+		[InlineData("CertificateLink", "BloodExamKind")]
+		[InlineData("DeleteLink", "CommentKind")]
+		[InlineData("EditLink", "CommentKind")]
+		[InlineData("EditLink", "SoapKind")]
 		public void HeadingLinkAsksForTheLicence(string link, string kind)
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();

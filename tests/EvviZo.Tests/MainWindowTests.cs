@@ -126,7 +126,7 @@ namespace EvviZo.Tests.Jobs
 			FormConsultHistory karte = ShowScreen(Mode("MODE_CONSULTHISTORY")).childFormConsultHistory;
 			object pet = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.PetRecord"), true);
 			Set(pet, "w", 7);
-			Set(karte, "mta", pet);
+			Set(karte, "CurrentKarte", pet);
 			((Label)Get(karte, "ekarteConsultDateLabel")).Text = "2027/02/10";
 			return karte;
 		}

@@ -195,14 +195,14 @@ namespace EvviZo.Tests.Jobs
 			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.CustomerRecord"), true);
 			Reflect.Set(owner, "x", "山田");
 			Reflect.Set(owner, "mh", "花子");
-			Reflect.Set(karte, "msz", owner);
+			Reflect.Set(karte, "CurrentCustomer", owner);
 			DataTable card = new DataTable();
 			foreach (string column in new[] { "代診者", "担当者", "担当理由", "予防済" })
 			{
 				card.Columns.Add(column, column == "担当理由" || column == "予防済" ? typeof(bool) : typeof(string));
 			}
 			card.Rows.Add("", "", false, false);
-			FormPrintSettingCertificate dialog = (FormPrintSettingCertificate)Activator.CreateInstance(typeof(FormPrintSettingCertificate), Reflect.Any, null, new object[] { FormPrintSettingCertificate.KYOKEN, owner, Reflect.Get(karte, "mta"), card.Rows[0] }, null);
+			FormPrintSettingCertificate dialog = (FormPrintSettingCertificate)Activator.CreateInstance(typeof(FormPrintSettingCertificate), Reflect.Any, null, new object[] { FormPrintSettingCertificate.KYOKEN, owner, Reflect.Get(karte, "CurrentKarte"), card.Rows[0] }, null);
 			List<Form> seen = Work(dialog, d =>
 			{
 				Reflect.Press(Get<CheckBox>(d, "cbx_disp_owner"));
@@ -226,7 +226,7 @@ namespace EvviZo.Tests.Jobs
 		public void CertificateAgeOfABirthThatIsNoDateIsBlank()
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();
-			Reflect.Set(Reflect.Get(karte, "mta"), "F", "不明");
+			Reflect.Set(Reflect.Get(karte, "CurrentKarte"), "F", "不明");
 			object owner = Activator.CreateInstance(typeof(MDIParentStart).Assembly.GetType("w.CustomerRecord"), true);
 			DataTable card = new DataTable();
 			foreach (string column in new[] { "代診者", "担当者", "担当理由", "予防済" })
@@ -234,7 +234,7 @@ namespace EvviZo.Tests.Jobs
 				card.Columns.Add(column, column == "担当理由" || column == "予防済" ? typeof(bool) : typeof(string));
 			}
 			card.Rows.Add("", "", false, false);
-			FormPrintSettingCertificate dialog = (FormPrintSettingCertificate)Activator.CreateInstance(typeof(FormPrintSettingCertificate), Reflect.Any, null, new object[] { FormPrintSettingCertificate.KYOKEN, owner, Reflect.Get(karte, "mta"), card.Rows[0] }, null);
+			FormPrintSettingCertificate dialog = (FormPrintSettingCertificate)Activator.CreateInstance(typeof(FormPrintSettingCertificate), Reflect.Any, null, new object[] { FormPrintSettingCertificate.KYOKEN, owner, Reflect.Get(karte, "CurrentKarte"), card.Rows[0] }, null);
 			string age = null;
 			Work(dialog, d =>
 			{
