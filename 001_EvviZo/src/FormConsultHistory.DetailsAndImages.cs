@@ -100,7 +100,7 @@ namespace EvviZo
 
                 // 去勢・避妊データ取得
                 DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(CurrentKarte.w, p_target);
-                // W reloads the rabies rows into KyokenTable as the dialog closes.
+                // W reloads the neutering rows into KyokenTable as the dialog closes.
                 frm2.FormClosing += new FormClosingEventHandler(W);
                 frm2.ShowDialog(this);
                 // exb is the dialog's flag that something was saved; only then is the target

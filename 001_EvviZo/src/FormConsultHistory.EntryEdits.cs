@@ -460,7 +460,7 @@ namespace EvviZo
 				if (flag)
 				{
 					dialogKyokenAddEdit.Visible = false;
-					wA(num);
+					vaccineCertificateSettingToolStripMenuItem2(num);
 				}
 
 				global::w.EtcFunction.x((System.Windows.Forms.Form) dialogKyokenAddEdit);
@@ -613,7 +613,7 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int num = Conversions.ToInteger(control.Tag);
-				wA(num);
+				vaccineCertificateSettingToolStripMenuItem2(num);
 			}
 		}
 
@@ -641,7 +641,7 @@ namespace EvviZo
 						if (dpb)
 						{
 							dialogFilariaExamAdd.Visible = false;
-							wa(num);
+							OpenFilaExamCertificateSetting(num);
 						}
 
 						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogFilariaExamAdd);
@@ -657,7 +657,7 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int num = Conversions.ToInteger(control.Tag);
-				__n1df697c51d78b5ec8221f245(num);
+				OpenFilaExamEdit(num);
 			}
 		}
 
@@ -686,7 +686,7 @@ namespace EvviZo
 						if (faf)
 						{
 							dialogNekoExamAdd.Visible = false;
-							wc(num);
+							OpenNekoExamCertificateSetting(num);
 						}
 
 						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNekoExamAdd);
@@ -711,7 +711,7 @@ namespace EvviZo
 					System.Data.DataTable dataTable = new System.Data.DataTable();
 					sqlDataAdapter.Fill(dataTable);
 					System.Data.DataRow dataRow = dataTable.Rows[0];
-					W(dataRow);
+					OpenNekoExamEdit(dataRow);
 				}
 				catch (System.Exception ex)
 				{
@@ -763,7 +763,7 @@ namespace EvviZo
 					if (fgt)
 					{
 						dialogNyoExamAddEdit.Visible = false;
-						wQ(num);
+						OpenNyoExamCertificateSetting(num);
 					}
 
 					global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNyoExamAddEdit);

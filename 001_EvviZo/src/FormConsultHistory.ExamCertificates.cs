@@ -168,7 +168,7 @@ namespace EvviZo
 			remarks = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.alzq()])) ? "" : Conversions.ToString(row[(string)g.kk.alzq()]));
 			template = template.Replace((string)g.kk.aoek(), items);
 			template = template.Replace((string)g.kk.aoel(), remarks);
-			this.a(ref template, this.FilaExamKind, examId);
+			this.InsertLinkTags(ref template, this.FilaExamKind, examId);
 			return template;
 		}
 
@@ -199,7 +199,7 @@ namespace EvviZo
 			template = template.Replace((string)g.kk.aoeb(), (string)g.kk.aoec() + firstValue);
 			template = template.Replace((string)g.kk.anvq(), (string)g.kk.aoed() + secondValue);
 			template = template.Replace((string)g.kk.aoee(), (string)g.kk.aoef() + thirdValue);
-			this.a(ref template, this.FilaExamKind, examId);
+			this.InsertLinkTags(ref template, this.FilaExamKind, examId);
 			return template;
 		}
 
@@ -208,32 +208,32 @@ namespace EvviZo
 		/// fields. An action matching none of them does nothing. The other dispatchers in this file
 		/// follow the same rule.
 		/// </summary>
-		private void wva(string action, int examId)
+		private void DispatchFilaExamLink(string action, int examId)
 		{
 			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				wa(examId);
+				OpenFilaExamCertificateSetting(examId);
 			}
 			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				ww(examId);
+				PrintFilaExamLabel(examId);
 			}
 			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				w9(examId);
+				EditFilaExam(examId);
 			}
 			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wx(examId);
+				DeleteFilaExam(examId);
 			}
 		}
 
-		private void ww(int examId)
+		private void PrintFilaExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqn(), examId);
 		}
 
-		private void w9(int examId)
+		private void EditFilaExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -242,7 +242,7 @@ namespace EvviZo
 			string message = "";
 			// The record check runs only after the licence check passes. On failure the message
 			// comes back from a(...) and is shown, then wsh() runs and nothing is printed.
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqo(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
@@ -251,17 +251,17 @@ namespace EvviZo
 			// wqd() runs before the exam id is passed on, so it is called only once the check
 			// above has passed.
 			wqd();
-			__n1df697c51d78b5ec8221f245(examId);
+			OpenFilaExamEdit(examId);
 		}
 
-		private void wx(int examId)
+		private void DeleteFilaExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqm(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
@@ -269,9 +269,9 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqn();
 			string kind = (string)g.kk.ahiq();
-			// The same title string is passed here and to wvk in ww, so both paths for this exam
+			// The same title string is passed here and to wvk in PrintFilaExamLabel, so both paths for this exam
 			// use one caption.
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
 		private string wvl(int examId)
@@ -335,33 +335,33 @@ namespace EvviZo
 					template = template.Replace((string)g.kk.anvq(), (string)g.kk.anvr() + secondValue);
 				}
 				template = template.Replace((string)g.kk.anvs(), thirdValue);
-				this.a(ref template, this.NekoExamKind, examId);
+				this.InsertLinkTags(ref template, this.NekoExamKind, examId);
 				result = template;
 			}
 			return result;
 		}
 
-		private void wvd(string action, int examId)
+		private void DispatchNekoExamLink(string action, int examId)
 		{
 			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				wc(examId);
+				OpenNekoExamCertificateSetting(examId);
 			}
 			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				wg(examId);
+				PrintNekoExamLabel(examId);
 			}
 			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				wF(examId);
+				EditNekoExam(examId);
 			}
 			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wb(examId);
+				DeleteNekoExam(examId);
 			}
 		}
 
-		private void wc(int examId)
+		private void OpenNekoExamCertificateSetting(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -380,19 +380,19 @@ namespace EvviZo
 			}
 		}
 
-		private void wg(int examId)
+		private void PrintNekoExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqj(), examId);
 		}
 
-		private void wF(int examId)
+		private void EditNekoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqk(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
@@ -401,17 +401,17 @@ namespace EvviZo
 			wqi();
 			// [0] throws if no row matches. This relies on the preceding a(...) check and wqi()
 			// reload having confirmed that the record exists.
-			this.W(this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
+			this.OpenNekoExamEdit(this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
 		}
 
-		private void wb(int examId)
+		private void DeleteNekoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqi(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
@@ -419,7 +419,7 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqj();
 			string kind = (string)g.kk.ahjr();
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
 		/// <summary>
@@ -455,27 +455,27 @@ namespace EvviZo
 			return builder.ToString();
 		}
 
-		private void wvg(string action, int examId)
+		private void DispatchNyoExamLink(string action, int examId)
 		{
 			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				wQ(examId);
+				OpenNyoExamCertificateSetting(examId);
 			}
 			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				w7(examId);
+				PrintNyoExamLabel(examId);
 			}
 			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				wW(examId);
+				EditNyoExam(examId);
 			}
 			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wh(examId);
+				DeleteNyoExam(examId);
 			}
 		}
 
-		private void wQ(int examId)
+		private void OpenNyoExamCertificateSetting(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -487,36 +487,36 @@ namespace EvviZo
 			dialogPrintSettingCertiNyoBen.ShowDialog(this);
 		}
 
-		private void w7(int examId)
+		private void PrintNyoExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqg(), examId);
 		}
 
-		private void wW(int examId)
+		private void EditNyoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqh(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
 				return;
 			}
 			wqo();
-			T(examId);
+			OpenNyoExamEdit(examId);
 		}
 
-		private void wh(int examId)
+		private void DeleteNyoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqf(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
@@ -524,7 +524,7 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqg();
 			string kind = (string)g.kk.amlz();
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
 		private string nak(List<int> ids)
@@ -556,27 +556,27 @@ namespace EvviZo
 			return builder.ToString();
 		}
 
-		private void wvi(string action, int examId)
+		private void DispatchBenExamLink(string action, int examId)
 		{
 			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				we(examId);
+				OpenBenExamCertificateSetting(examId);
 			}
 			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				w8(examId);
+				PrintBenExamLabel(examId);
 			}
 			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				wv(examId);
+				EditBenExam(examId);
 			}
 			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wG(examId);
+				DeleteBenExam(examId);
 			}
 		}
 
-		private void we(int examId)
+		private void OpenBenExamCertificateSetting(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -586,36 +586,36 @@ namespace EvviZo
 			dialogPrintSettingCertiNyoBen.ShowDialog(this);
 		}
 
-		private void w8(int examId)
+		private void PrintBenExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqd(), examId);
 		}
 
-		private void wv(int examId)
+		private void EditBenExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqe(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
 				return;
 			}
 			wqq();
-			this.O(examId);
+			this.OpenBenExamEdit(examId);
 		}
 
-		private void wG(int examId)
+		private void DeleteBenExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqc(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
@@ -623,7 +623,7 @@ namespace EvviZo
 			}
 			string title = (string)g.kk.anqd();
 			string kind = (string)g.kk.amlv();
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
 		/// <summary>
@@ -732,7 +732,7 @@ namespace EvviZo
 			}
 			template = template.Replace((string)g.kk.anva(), title);
 			template = template.Replace((string)g.kk.anvb(), judgement);
-			this.a(ref template, kind, examId);
+			this.InsertLinkTags(ref template, kind, examId);
 			return template;
 		}
 

@@ -335,11 +335,11 @@ namespace EvviZo
 
 		private void DeleteSoapButton_Click(object sender, EventArgs e)
 		{
-			// The SOAP of the chosen row goes (wl asks first and reads the day again).
+			// The SOAP of the chosen row goes (DeleteSoap asks first and reads the day again).
 			System.Data.DataRow row = SelectedListRow(GrdSoap);
 			if (row != null)
 			{
-				wl(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[0]));
+				DeleteSoap(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[0]));
 			}
 		}
 
@@ -543,7 +543,7 @@ namespace EvviZo
 
 		private void dailyWebBrowser_DocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs e)
 		{
-			nak(sender, e);
+			WebBrowser1_DocumentCompleted(sender, e);
 		}
 
 		private void dailyWebBrowser_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e)
@@ -965,7 +965,7 @@ namespace EvviZo
 
 		private void fkPrintButton_Click(object sender, EventArgs e)
 		{
-			wa(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+			OpenFilaExamCertificateSetting(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void g5(object sender, EventArgs e)
@@ -1115,7 +1115,7 @@ namespace EvviZo
 
 		private void nkPrintButton_Click(object sender, EventArgs e)
 		{
-			wc(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+			OpenNekoExamCertificateSetting(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nomiDelButton_Click(object sender, EventArgs e)
@@ -1146,7 +1146,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			T(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+			OpenNyoExamEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nyGrid_SelChange(object sender, EventArgs e)
@@ -1327,9 +1327,9 @@ namespace EvviZo
 		{
 		}
 
-		private void yf(object sender, EventArgs e)
+		private void HeadingLink_Click(object sender, EventArgs e)
 		{
-			// A link of a record's heading on the karte's page (nak joins it): a() wrote the link
+			// A link of a record's heading on the karte's page (WebBrowser1_DocumentCompleted joins it): InsertLinkTags wrote the link
 			// (CertificateLink, LabelLink, EditLink, DeleteLink), the record's kind (SoapKind ... KyokenKind) and the record's id before the
 			// heading; the kind's dispatcher does the link's job for the record.
 			HtmlElement element = sender as HtmlElement;
@@ -1347,48 +1347,48 @@ namespace EvviZo
 			string kind = tag[1];
 			if (kind == SoapKind)
 			{
-				y(link, id);
+				HandleSoapLink(link, id);
 			}
 			else if (kind == CommentKind)
 			{
-				t(link, id);
+				HandleCommentLink(link, id);
 			}
 			else if (kind == BloodExamKind)
 			{
 				// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
-				wvt(link, id, wqv());
+				HandleBloodExamLink(link, id, wqv());
 			}
 			else if (kind == FilaExamKind)
 			{
-				v(link, id);
+				HandleFilaExamLink(link, id);
 			}
 			else if (kind == NekoExamKind)
 			{
-				G(link, id);
+				HandleNekoExamLink(link, id);
 			}
 			else if (kind == NyoExamKind)
 			{
-				H(link, id);
+				HandleNyoExamLink(link, id);
 			}
 			else if (kind == BenExamKind)
 			{
-				r(link, id);
+				HandleBenExamLink(link, id);
 			}
 			else if (kind == VacKind)
 			{
-				q(link, id);
+				HandleVaccineLink(link, id);
 			}
 			else if (kind == FilaKind)
 			{
-				K(link, id);
+				HandleFilariaLink(link, id);
 			}
 			else if (kind == NomiKind)
 			{
-				s(link, id);
+				HandleNomiLink(link, id);
 			}
 			else if (kind == KyokenKind)
 			{
-				d(link, id);
+				HandleKyokenLink(link, id);
 			}
 		}
 

@@ -88,40 +88,40 @@ namespace EvviZo
             return Comment;
         }
 
-        private void nak(object sender, WebBrowserDocumentCompletedEventArgs args)
+        private void WebBrowser1_DocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs args)
         {
             WebBrowser browser = (WebBrowser)sender;
             string tag_name = global::g.kk.anqz();
             HtmlElementCollection elements = browser.Document.GetElementsByTagName(tag_name);
             foreach (HtmlElement element in elements)
             {
-                element.Click -= yf;
-                element.Click += yf;
+                element.Click -= HeadingLink_Click;
+                element.Click += HeadingLink_Click;
             }
 
             HtmlElement body = browser.Document.Body;
             body.Style = body.Style + global::g.kk.anra();
         }
 
-        private void wvt(string type, int hakenIndex, string miruTermed)
+        private void HandleBloodExamLink(string type, int hakenIndex, string miruTermed)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        u(hakenIndex);
+                        OpenBloodExamCertificateSetting(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        wD(hakenIndex);
+                        PrintBloodExamLabel(hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        Q(hakenIndex, miruTermed);
+                        EditBloodExam(hakenIndex, miruTermed);
                         break;
                     }
 
@@ -133,121 +133,121 @@ namespace EvviZo
             }
         }
 
-        private void v(string type, int hakenIndex)
+        private void HandleFilaExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        wa(hakenIndex);
+                        OpenFilaExamCertificateSetting(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.FilaExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.FilaExam, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wR(hakenIndex);
+                        EditFilaExam(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        w6(hakenIndex);
+                        DeleteFilaExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void G(string type, int hakenIndex)
+        private void HandleNekoExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        wc(hakenIndex);
+                        OpenNekoExamCertificateSetting(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.NekoExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.NekoExam, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wT(hakenIndex);
+                        EditNekoExam(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        wO(hakenIndex);
+                        DeleteNekoExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void H(string type, int hakenIndex)
+        private void HandleNyoExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        wQ(hakenIndex);
+                        OpenNyoExamCertificateSetting(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.NyoExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.NyoExam, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wL(hakenIndex);
+                        EditNyoExam(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        wB(hakenIndex);
+                        DeleteNyoExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void r(string type, int hakenIndex)
+        private void HandleBenExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        we(hakenIndex);
+                        OpenBenExamCertificateSetting(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.BenExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.BenExam, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wU(hakenIndex);
+                        EditBenExam(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        w5(hakenIndex);
+                        DeleteBenExam(hakenIndex);
                         break;
                     }
             }
@@ -265,115 +265,115 @@ namespace EvviZo
             }
         }
 
-        private void q(string type, int hakenIndex)
+        private void HandleVaccineLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        wH(hakenIndex);
+                        vaccineCertificateSettingToolStripMenuItem1(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.Vac, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Vac, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wp(hakenIndex);
+                        exportConsultCertificate(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        wZ(hakenIndex);
+                        exportMemo_VaccineV2(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void K(string type, int hakenIndex)
+        private void HandleFilariaLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        wK(hakenIndex);
+                        filariaCertificateSettingToolStripMenuItem(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.Fila, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Fila, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wI(hakenIndex);
+                        exportConsultCertificateFilaria(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        wY(hakenIndex);
+                        exportMemoFilaria(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void s(string type, int hakenIndex)
+        private void HandleNomiLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == LabelLink:
                     {
-                        a(ConsultTypeEnum.Nomi, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Nomi, hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == EditLink:
                     {
-                        wn(hakenIndex);
+                        exportConsultCertificateNomi(hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == DeleteLink:
                     {
-                        wk(hakenIndex);
+                        exportMemoNomi(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void d(string type, int hakenIndex)
+        private void HandleKyokenLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == CertificateLink:
                     {
-                        wE(hakenIndex);
+                        vaccineCertificateSettingToolStripMenuItem2(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.Kyoken, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Kyoken, hakenIndex);
                         break;
                     }
 
                 case var case2 when case2 == EditLink:
                     {
-                        wf(hakenIndex);
+                        exportConsultCertificateKyoken(hakenIndex);
                         break;
                     }
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        wC(hakenIndex);
+                        exportMemoKyoken(hakenIndex);
                         break;
                     }
             }
@@ -422,25 +422,25 @@ namespace EvviZo
             }
         }
 
-        private void y(string type, int hakenIndex)
+        private void HandleSoapLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == EditLink:
                     {
-                        wi(hakenIndex);
+                        EditSoap(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == DeleteLink:
                     {
-                        wl(hakenIndex);
+                        DeleteSoap(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void wl(int hakenIndex)
+        private void DeleteSoap(int hakenIndex)
         {
             var rcd = global::w.EtcFunction.CheckLicense(true);
             if (Conversions.ToBoolean(!rcd))
@@ -579,19 +579,19 @@ namespace EvviZo
             }
         }
 
-        private void t(string type, int hakenIndex)
+        private void HandleCommentLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
                 case var @case when @case == EditLink:
                     {
-                        wm(hakenIndex);
+                        EditComment(hakenIndex);
                         break;
                     }
 
                 case var case1 when case1 == DeleteLink:
                     {
-                        wP(hakenIndex);
+                        DeleteComment(hakenIndex);
                         break;
                     }
             }

@@ -17,9 +17,9 @@ namespace EvviZo
 			return LockCheckAnotherLock();
 		}
 
-		// FilariaExamEdit_Click, w9: the filaria exam's edit opens on its row of the pet's filaria
+		// FilariaExamEdit_Click, EditFilaExam: the filaria exam's edit opens on its row of the pet's filaria
 		// exams (FilaExamTable), with the dialog's constructor for a saved exam
-		private void __n1df697c51d78b5ec8221f245(int p0)
+		private void OpenFilaExamEdit(int p0)
 		{
 			System.Data.DataRow[] rows = FilaExamTable.Select(Texts.FilterFilaExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
@@ -49,10 +49,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
 		}
 
-		// wvt's delete is wuk's (FormConsultHistory2)
+		// HandleBloodExamLink's delete is DispatchBloodExamLink's (FormConsultHistory2)
 		private void __n7902699be42c8a8e46fbbb45(int p0, string p1)
 		{
-			P(p0);
+			DeleteBloodExam(p0);
 		}
 
 		// a
@@ -138,8 +138,8 @@ namespace EvviZo
 			return CreateHistoryReport(p0, p1);
 		}
 
-		// v, G, H, r
-		private void a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
+		// HandleFilaExamLink, HandleNekoExamLink, HandleNyoExamLink, HandleBenExamLink
+		private void PrintLabel(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
 		{
 			// The label print of the record (LabelLink), as the other records' dispatchers have it.
 			switch (p0)
@@ -157,19 +157,19 @@ namespace EvviZo
 					printKyotuLabel(p1);
 					break;
 				case ConsultTypeEnum.FilaExam:
-					ww(p1);
+					PrintFilaExamLabel(p1);
 					break;
 				case ConsultTypeEnum.NekoExam:
-					wg(p1);
+					PrintNekoExamLabel(p1);
 					break;
 				case ConsultTypeEnum.NyoExam:
-					w7(p1);
+					PrintNyoExamLabel(p1);
 					break;
 				case ConsultTypeEnum.BenExam:
-					w8(p1);
+					PrintBenExamLabel(p1);
 					break;
 				default:
-					throw new NotSupportedException("FormConsultHistory.a");
+					throw new NotSupportedException("FormConsultHistory.PrintLabel");
 			}
 		}
 
@@ -252,13 +252,6 @@ namespace EvviZo
 		private void a(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
-		}
-
-		// w9, wx, wF, wb: the record's check before its links' jobs, which
-		// CheckRequestState holds
-		private bool a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
-		{
-			return CheckRequestState(p0, p1, ref p2);
 		}
 
 		// SaveSpec: the consult's fee items go onto the spec (its id, its number, the fee or
@@ -450,10 +443,10 @@ namespace EvviZo
 		}
 
 		// DialogBenExamAddEdit_Closing: the stool exam just saved gets its certificate's print setting, as its record's
-		// link offers it (we)
+		// link offers it (OpenBenExamCertificateSetting)
 		private void displayBenCurrent(int p0)
 		{
-			we(p0);
+			OpenBenExamCertificateSetting(p0);
 		}
 
 		// confLock, selectchange_db
@@ -462,22 +455,22 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.DispRegDatetime");
 		}
 
-		// yf's copy OnWebBrowserElementClick: the filaria's links go to its dispatcher K
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the filaria's links go to its dispatcher HandleFilariaLink
 		private void ExecuteCeiteDisp(string p0, int p1)
 		{
-			K(p0, p1);
+			HandleFilariaLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the urine exam's links go to its dispatcher H
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the urine exam's links go to its dispatcher HandleNyoExamLink
 		private void ExecuteCreateXray(string p0, int p1)
 		{
-			H(p0, p1);
+			HandleNyoExamLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the flea's links go to its dispatcher s
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the flea's links go to its dispatcher HandleNomiLink
 		private void ExecuteHoukaDisp(string p0, int p1)
 		{
-			s(p0, p1);
+			HandleNomiLink(p0, p1);
 		}
 
 		// exportMemoMainLogic: the record of the kind is deleted and taken off its consult's items
@@ -487,22 +480,22 @@ namespace EvviZo
 			RemoveHistoryItem(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the vaccine's links go to its dispatcher q
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the vaccine's links go to its dispatcher HandleVaccineLink
 		private void ExecutePlanDisp(string p0, int p1)
 		{
-			q(p0, p1);
+			HandleVaccineLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the rabies's links go to its dispatcher d
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the rabies's links go to its dispatcher HandleKyokenLink
 		private void ExecuteSaison(string p0, int p1)
 		{
-			d(p0, p1);
+			HandleKyokenLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the stool exam's links go to its dispatcher r
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the stool exam's links go to its dispatcher HandleBenExamLink
 		private void ExecuteWebKarte(string p0, int p1)
 		{
-			r(p0, p1);
+			HandleBenExamLink(p0, p1);
 		}
 
 		// IsExistConsultHistory
@@ -589,7 +582,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.HistoryDisp");
 		}
 
-		// wuz
+		// DispatchCommentLink
 		private void i(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.i");
@@ -667,7 +660,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.LockDispose");
 		}
 
-		// wuk
+		// DispatchBloodExamLink
 		private void m(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.m");
@@ -685,28 +678,28 @@ namespace EvviZo
 			return CreateHistoryReport(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the cat exam's links go to its dispatcher G
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the cat exam's links go to its dispatcher HandleNekoExamLink
 		private void MovejpgPageScroll(string p0, int p1)
 		{
-			G(p0, p1);
+			HandleNekoExamLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the filaria exam's links go to its dispatcher v
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the filaria exam's links go to its dispatcher HandleFilaExamLink
 		private void MovejpgPageScrollEx(string p0, int p1)
 		{
-			v(p0, p1);
+			HandleFilaExamLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the comment's links go to its dispatcher t
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the comment's links go to its dispatcher HandleCommentLink
 		private void MoveWebPageScroll(string p0, int p1)
 		{
-			t(p0, p1);
+			HandleCommentLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the SOAP's links go to its dispatcher y
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the SOAP's links go to its dispatcher HandleSoapLink
 		private void MovewebPageScrollEx(string p0, int p1)
 		{
-			y(p0, p1);
+			HandleSoapLink(p0, p1);
 		}
 
 		// a
@@ -745,10 +738,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.NotEditingDataGridViewChangeProcess");
 		}
 
-		// benExamItem_Click, wv
-		private void O(int p0)
+		// benExamItem_Click, EditBenExam
+		private void OpenBenExamEdit(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.O");
+			throw new NotSupportedException("FormConsultHistory.OpenBenExamEdit");
 		}
 
 		// CallCommand
@@ -773,12 +766,6 @@ namespace EvviZo
 		private void printMainLogic(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.printMainLogic");
-		}
-
-		// wvt's edit is wuk's (FormConsultHistory2)
-		private void Q(int p0, string p1)
-		{
-			c(p0, p1);
 		}
 
 		// exportMemoMainLogic: a record changed meanwhile: the karte is drawn again (wsh)
@@ -842,9 +829,9 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ShowHistory");
 		}
 
-		// wW: the urine exam's edit opens on its row of the pet's urine exams (NyoExamTable), with the
+		// EditNyoExam: the urine exam's edit opens on its row of the pet's urine exams (NyoExamTable), with the
 		// dialog's constructor for a saved exam
-		private void T(int p0)
+		private void OpenNyoExamEdit(int p0)
 		{
 			System.Data.DataRow[] rows = NyoExamTable.Select(Texts.FilterNyoExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
@@ -863,9 +850,9 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 		}
 
-		// wvt, wuk: the blood exam's certificate print setting for the record, as the other
-		// exams' links open theirs (wQ, we)
-		private void u(int p0)
+		// HandleBloodExamLink, DispatchBloodExamLink: the blood exam's certificate print setting for the record, as the other
+		// exams' links open theirs (OpenNyoExamCertificateSetting, OpenBenExamCertificateSetting)
+		private void OpenBloodExamCertificateSetting(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -882,10 +869,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.updateESpecCommand");
 		}
 
-		// yf's copy OnWebBrowserElementClick: the blood exam's links go to its dispatcher wvt
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the blood exam's links go to its dispatcher HandleBloodExamLink
 		private void UpdateImageJpgLoad(string p0, int p1, object p2)
 		{
-			wvt(p0, p1, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p2));
+			HandleBloodExamLink(p0, p1, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p2));
 		}
 
 		// exportMemoMainLogic,
@@ -912,10 +899,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.View_Voice");
 		}
 
-		// NekoExamEdit_Click, wF
-		private void W(System.Data.DataRow p0)
+		// NekoExamEdit_Click, EditNekoExam
+		private void OpenNekoExamEdit(System.Data.DataRow p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.W");
+			throw new NotSupportedException("FormConsultHistory.OpenNekoExamEdit");
 		}
 
 		// w3
@@ -930,27 +917,8 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.w1cc");
 		}
 
-		// r's link is wvi's
-		private void w5(int p0)
-		{
-			wG(p0);
-		}
-
-		// v's link is wva's
-		private void w6(int p0)
-		{
-			wx(p0);
-		}
-
-		// KyokenAddEdit_FormClosing, KyokenShow_Click: the rabies record's certificate print setting, as its
-		// record's link opens it (wE)
-		private void wA(int p0)
-		{
-			vaccineCertificateSettingToolStripMenuItem2(p0);
-		}
-
-		// v, FilariaExamAdd_FormClosing, wva
-		private void wa(int p0)
+		// HandleFilaExamLink, FilariaExamAdd_FormClosing, DispatchFilaExamLink
+		private void OpenFilaExamCertificateSetting(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -971,51 +939,15 @@ namespace EvviZo
 			}
 		}
 
-		// H's link is wvg's
-		private void wB(int p0)
-		{
-			wh(p0);
-		}
-
-		// d's link is createKyotuPrint's
-		private void wC(int p0)
-		{
-			exportMemoKyoken(p0);
-		}
-
-		// wvt: the blood exam's link (LabelLink) goes where the other exams' go (ww, wg, w7, w8)
-		private void wD(int p0)
+		// HandleBloodExamLink: the blood exam's link (LabelLink) goes where the other exams' go (PrintFilaExamLabel, PrintNekoExamLabel, PrintNyoExamLabel, PrintBenExamLabel)
+		private void PrintBloodExamLabel(int p0)
 		{
 			wvk((string)global::g.kk.anqq(), p0);
 		}
 
-		// d's link is createKyotuPrint's
-		private void wE(int p0)
-		{
-			vaccineCertificateSettingToolStripMenuItem2(p0);
-		}
-
-		// d's link is createKyotuPrint's
-		private void wf(int p0)
-		{
-			exportConsultCertificateKyoken(p0);
-		}
-
-		// q's link is createVaccinePrint's
-		private void wH(int p0)
-		{
-			vaccineCertificateSettingToolStripMenuItem1(p0);
-		}
-
-		// K's link is createFilariaPrint's
-		private void wI(int p0)
-		{
-			exportConsultCertificateFilaria(p0);
-		}
-
-		// y: the SOAP's edit opens on its row of the day's SOAPs (SoapTable, as wl finds it) and the
+		// HandleSoapLink: the SOAP's edit opens on its row of the day's SOAPs (SoapTable, as DeleteSoap finds it) and the
 		// day is read again once it is saved, as the SOAP entry does
-		private void wi(int p0)
+		private void EditSoap(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -1046,51 +978,21 @@ namespace EvviZo
 			LoadNomiHistory();
 		}
 
-		// K's link is createFilariaPrint's
-		private void wK(int p0)
-		{
-			filariaCertificateSettingToolStripMenuItem(p0);
-		}
-
-		// s's link is createNomiPrint's
-		private void wk(int p0)
-		{
-			exportMemoNomi(p0);
-		}
-
-		// H's link is wvg's
-		private void wL(int p0)
-		{
-			wW(p0);
-		}
-
-		// t: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
-		private void wm(int p0)
+		// HandleCommentLink: the comment's edit, after the record's check its delete makes (DeleteComment, FormConsultHistory2)
+		private void EditComment(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!a(ConsultTypeEnum.MedicalMemo, p0, ref message))
+			if (!CheckRequestState(ConsultTypeEnum.MedicalMemo, p0, ref message))
 			{
 				MessageBox.Show(message, (string)global::g.kk.aoex(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				wsh();
 				return;
 			}
 			EditConsultComment(p0);
-		}
-
-		// s's link is createNomiPrint's
-		private void wn(int p0)
-		{
-			exportConsultCertificateNomi(p0);
-		}
-
-		// G's link is wvd's
-		private void wO(int p0)
-		{
-			wb(p0);
 		}
 
 		// z
@@ -1103,18 +1005,6 @@ namespace EvviZo
 		private void WorksheetScrollLast()
 		{
 			throw new NotSupportedException("FormConsultHistory.WorksheetScrollLast");
-		}
-
-		// t's delete is wuz's (FormConsultHistory2)
-		private void wP(int p0)
-		{
-			l(p0);
-		}
-
-		// q's link is createVaccinePrint's
-		private void wp(int p0)
-		{
-			exportConsultCertificate(p0);
 		}
 
 		// RunCommand
@@ -1177,13 +1067,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// wx, wb, wh, wG: the memo of a record, as exportMemoMainLogic puts it out for the same keys
-		private void wq(string p0, string p1, int p2)
-		{
-			exportMemoMainLogic(p0, p1, p2);
-		}
-
-		// w9: the pet's filaria exams are read again (x)
+		// EditFilaExam: the pet's filaria exams are read again (x)
 		private void wqd()
 		{
 			ReadKarteTable(x);
@@ -1195,7 +1079,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wqg");
 		}
 
-		// wc, wF: the pet's cat exams are read again (c)
+		// OpenNekoExamCertificateSetting, EditNekoExam: the pet's cat exams are read again (c)
 		private void wqi()
 		{
 			ReadKarteTable(c);
@@ -1208,13 +1092,13 @@ namespace EvviZo
 			ShowConsultDay(wqv());
 		}
 
-		// wW: the pet's urine exams are read again (gq)
+		// EditNyoExam: the pet's urine exams are read again (gq)
 		private void wqo()
 		{
 			ReadKarteTable(gq);
 		}
 
-		// wv: the pet's stool exams are read again (F)
+		// EditBenExam: the pet's stool exams are read again (F)
 		private void wqq()
 		{
 			ReadKarteTable(F);
@@ -1243,12 +1127,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wqw");
 		}
 
-		// v's link is wva's
-		private void wR(int p0)
-		{
-			w9(p0);
-		}
-
 		// ReloadBloodExamHistory
 		private void wra()
 		{
@@ -1267,7 +1145,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wse");
 		}
 
-		// VitalEdit_Click, w9 and its siblings, EditVitalSign and its siblings: the karte is drawn again with the day
+		// VitalEdit_Click, EditFilaExam and its siblings, EditVitalSign and its siblings: the karte is drawn again with the day
 		// shown read again (wqk)
 		private void wsh()
 		{
@@ -1285,12 +1163,6 @@ namespace EvviZo
 		private void wso()
 		{
 			throw new NotSupportedException("FormConsultHistory.wso");
-		}
-
-		// G's link is wvd's
-		private void wT(int p0)
-		{
-			wF(p0);
 		}
 
 		// p, wth
@@ -1320,12 +1192,6 @@ namespace EvviZo
 		private void wtu()
 		{
 			throw new NotSupportedException("FormConsultHistory.wtu");
-		}
-
-		// r's link is wvi's
-		private void wU(int p0)
-		{
-			wv(p0);
 		}
 
 		// __n6b86b273ff34fce19d6b804e
@@ -1382,7 +1248,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wV");
 		}
 
-		// ww, wg, w7, w8
+		// PrintFilaExamLabel, PrintNekoExamLabel, PrintNyoExamLabel, PrintBenExamLabel
 		private void wvk(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvk");
@@ -1412,23 +1278,11 @@ namespace EvviZo
 			return getPhpCode(p0);
 		}
 
-		// Accessors.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (u), as
-		// the other exams' entries open theirs after saving (wa, wc, wQ)
+		// Accessors.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (OpenBloodExamCertificateSetting), as
+		// the other exams' entries open theirs after saving (OpenFilaExamCertificateSetting, OpenNekoExamCertificateSetting, OpenNyoExamCertificateSetting)
 		private void wwe(int p0, int p1)
 		{
-			u(p0);
-		}
-
-		// K's link is createFilariaPrint's
-		private void wY(int p0)
-		{
-			exportMemoFilaria(p0);
-		}
-
-		// q's link is createVaccinePrint's
-		private void wZ(int p0)
-		{
-			exportMemo_VaccineV2(p0);
+			OpenBloodExamCertificateSetting(p0);
 		}
 
 		// BuildSteroidHtml, nak: the flea records' ids in the order getPinCode reads them

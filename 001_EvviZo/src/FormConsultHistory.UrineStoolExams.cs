@@ -162,7 +162,7 @@ namespace EvviZo
 				return;//====================================>>>
 			Control ctl = (Control)sender;
 			int iIdx = Convert.ToInt32(ctl.Tag);
-			O(iIdx);
+			OpenBenExamEdit(iIdx);
 		}
 
 

@@ -1283,7 +1283,7 @@ namespace EvviZo
                 PreviewKeyDownEventHandler previewKeyDownEventHandler = F;
                 // DocumentCompleted can be raised more than once for one navigation when the page
                 // contains frames. Its handler should not assume it runs once.
-                WebBrowserDocumentCompletedEventHandler webBrowserDocumentCompletedEventHandler = nak;
+                WebBrowserDocumentCompletedEventHandler webBrowserDocumentCompletedEventHandler = WebBrowser1_DocumentCompleted;
                 if (withEventsField_WebBrowser1 != null)
                 {
                     withEventsField_WebBrowser1.PreviewKeyDown -= previewKeyDownEventHandler;

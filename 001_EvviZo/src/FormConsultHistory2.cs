@@ -8,7 +8,7 @@ namespace EvviZo {
         /// <summary>
         /// 文字列中の各見出しの直前に、種別タグ・元タグ・IDを挿入します。
         /// </summary>
-        private void a(ref global::System.String text, global::System.String sourceTag, global::System.Int32 id) {
+        private void InsertLinkTags(ref global::System.String text, global::System.String sourceTag, global::System.Int32 id) {
             // Inserts the type tag, the source tag and the id before each of four headings. The
             // tag text is built the same way each time; only the type field (CertificateLink, LabelLink, EditLink or DeleteLink)
             // differs.
@@ -60,7 +60,7 @@ namespace EvviZo {
             global::System.Int32 historyId = Conversions.ToInteger(row[(string)global::g.kk.ahax()]);
             // Tags are inserted before the placeholders are replaced, so the headings are found in
             // the bare template and not in user text put in later.
-            this.a(ref format, this.SoapKind, historyId);
+            this.InsertLinkTags(ref format, this.SoapKind, historyId);
             global::System.String time = (string)global::g.kk.zqj();
             if (!Information.IsDBNull(row[(string)global::g.kk.anfx()])) {
                 global::System.String stamp = Conversions.ToString(row[(string)global::g.kk.anfx()]);
@@ -182,7 +182,7 @@ namespace EvviZo {
             return format;
         }
         
-        private void wux(global::System.String tag, global::System.Int32 id) {
+        private void DispatchVitalLink(global::System.String tag, global::System.Int32 id) {
             if (Operators.CompareString(tag, this.EditLink, false) == 0) {
                 this.EditVitalSign(id);
             }
@@ -320,7 +320,7 @@ namespace EvviZo {
                 if (formatAdapter != null) ((global::System.IDisposable)(formatAdapter)).Dispose();
             }
             format = this.wvf(format);
-            this.a(ref format, this.CommentKind, examId);
+            this.InsertLinkTags(ref format, this.CommentKind, examId);
             global::System.Data.DataRow row = comments.Rows[0];
             global::System.String item1 = Conversions.ToString(row[(string)global::g.kk.anru()]);
             global::System.String item2;
@@ -364,30 +364,30 @@ namespace EvviZo {
             return format;
         }
         
-        private void wuz(global::System.String tag, global::System.Int32 id) {
+        private void DispatchCommentLink(global::System.String tag, global::System.Int32 id) {
             if (Operators.CompareString(tag, this.EditLink, false) == 0) {
                 this.i(id);
             }
             else if (Operators.CompareString(tag, this.DeleteLink, false) == 0) {
-                this.l(id);
+                this.DeleteComment(id);
             }
         }
         
-        private void l(global::System.Int32 id) {
+        private void DeleteComment(global::System.Int32 id) {
             if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             global::System.String message = "";
             // The record is checked as a medical memo before a confirmation message is built and
             // passed with the id to wq(first, second, id).
-            if (!this.a(FormConsultHistory.ConsultTypeEnum.MedicalMemo, id, ref message)) {
+            if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.MedicalMemo, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.aoex(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
                 this.wsh();
             }
             else {
                 global::System.String first = (string)global::g.kk.anoc();
                 global::System.String second = (string)global::g.kk.afvt();
-                this.wq(first, second, id);
+                this.exportMemoMainLogic(first, second, id);
             }
         }
         
@@ -519,7 +519,7 @@ namespace EvviZo {
             format = format.Replace((string)global::g.kk.anvv(), items);
             // Tagging happens after the items are substituted. Heading text inside the item values
             // could therefore also receive a tag.
-            this.a(ref format, this.BloodExamKind, bloodExamId);
+            this.InsertLinkTags(ref format, this.BloodExamKind, bloodExamId);
             return format;
         }
         
@@ -527,18 +527,18 @@ namespace EvviZo {
         /// Dispatches by section type tag. The text argument is used only for the blood-test
         /// editor, and unknown tags do nothing.
         /// </summary>
-        private void wuk(global::System.String tag, global::System.Int32 id, global::System.String text) {
+        private void DispatchBloodExamLink(global::System.String tag, global::System.Int32 id, global::System.String text) {
             if (Operators.CompareString(tag, this.CertificateLink, false) == 0) {
-                this.u(id);
+                this.OpenBloodExamCertificateSetting(id);
             }
             else if (Operators.CompareString(tag, this.LabelLink, false) == 0) {
                 this.m(id);
             }
             else if (Operators.CompareString(tag, this.EditLink, false) == 0) {
-                this.c(id, text);
+                this.EditBloodExam(id, text);
             }
             else if (Operators.CompareString(tag, this.DeleteLink, false) == 0) {
-                this.P(id);
+                this.DeleteBloodExam(id);
             }
         }
         
@@ -561,14 +561,14 @@ namespace EvviZo {
             this.Cursor = global::System.Windows.Forms.Cursors.Default;
         }
         
-        private void c(global::System.Int32 id, global::System.String text) {
+        private void EditBloodExam(global::System.Int32 id, global::System.String text) {
             if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             global::System.String message = "";
             // The record must pass the type check before editing. On failure the list is
             // refreshed, since the record may have changed.
-            if (!this.a(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
+            if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.anqs(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
                 this.wsh();
             }
@@ -584,21 +584,21 @@ namespace EvviZo {
             }
         }
         
-        private void P(global::System.Int32 id) {
+        private void DeleteBloodExam(global::System.Int32 id) {
             if (!global::w.EtcFunction.CheckLicense(true)) {
                 return ;
             }
             global::System.String message = "";
             // The same check is made as in the blood-test editor. Here a success builds a message
             // pair for wq(first, second, id) instead of opening the editor.
-            if (!this.a(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
+            if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.anqp(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
                 this.wsh();
             }
             else {
                 global::System.String first = (string)global::g.kk.anqq();
                 global::System.String second = (string)global::g.kk.anqr();
-                this.wq(first, second, id);
+                this.exportMemoMainLogic(first, second, id);
             }
         }
     }

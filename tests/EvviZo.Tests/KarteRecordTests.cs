@@ -34,7 +34,7 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// A click on a link of a record's heading (nak joins each link to yf). a() writes the link, the
+		// A click on a link of a record's heading (WebBrowser1_DocumentCompleted joins each link to HeadingLink_Click). InsertLinkTags writes the link, the
 		// record's kind and its id with the hidden separator; the hidden link and kind names get their
 		// own field names as stand-ins. Returns the forms the click opened.
 		internal static List<Form> ClickLink(FormConsultHistory karte, string link, string kind, int id)
@@ -47,7 +47,7 @@ namespace EvviZo.Tests.Jobs
 				try
 				{
 					Array.ForEach(names, name => Reflect.Set(karte, name, name));
-					Reflect.Call(karte, "yf", element, EventArgs.Empty);
+					Reflect.Call(karte, "HeadingLink_Click", element, EventArgs.Empty);
 				}
 				finally
 				{
