@@ -444,24 +444,24 @@ namespace EvviZo
 		internal bool m_isPreview;
 
 		/// <summary>
-		/// カルテに帳票を作らせる: 一件 (One) は a、履歴 (Histoty) は wq、グラフと一覧 (Graph, CSV、血液一覧から開いたとき)
-		/// は対象と印刷の形を渡す a。
+		/// カルテに帳票を作らせる: 一件 (One) は PrintBloodCertificate、履歴 (Histoty) は PrintBloodHistoryCertificate、グラフと一覧 (Graph, CSV、血液一覧から開いたとき)
+		/// は対象と印刷の形を渡す PrintBloodCertificate。
 		/// </summary>
 		private void PrintByKarte()
 		{
 			FormConsultHistory karte = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory;
 			if (!m_isBloodList && m_printMode == PrintMode.One)
 			{
-				karte.a(this);
+				karte.PrintBloodCertificate(this);
 			}
 			else if (!m_isBloodList && m_printMode == PrintMode.Histoty)
 			{
-				karte.wq(this);
+				karte.PrintBloodHistoryCertificate(this);
 			}
 			else
 			{
 				int target = m_isBloodList ? m_selPetId : Conversions.ToInteger(Conversion.Val(m_targetId));
-				karte.a(this, target, (int)m_printMode);
+				karte.PrintBloodCertificate(this, target, (int)m_printMode);
 			}
 		}
 

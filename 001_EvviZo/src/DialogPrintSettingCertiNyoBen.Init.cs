@@ -309,15 +309,15 @@ namespace EvviZo
 			FormConsultHistory karte = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory;
 			if (rbtn_combine.Checked)
 			{
-				karte.nak(this);
+				karte.PrintNyoBenCertificate(this);
 			}
 			else if (nyo_ben_select == 0)
 			{
-				karte.wq(this);
+				karte.PrintNyoCertificate(this);
 			}
 			else
 			{
-				karte.a(this);
+				karte.PrintBenCertificate(this);
 			}
 			DialogResult = DialogResult.OK;
 			Close();
@@ -471,11 +471,11 @@ namespace EvviZo
 			}
 			else if (nyo_ben_select == 0)
 			{
-				report = karte.wq(path, this);
+				report = karte.MakeNyoCertificate(path, this);
 			}
 			else
 			{
-				report = karte.a(path, this);
+				report = karte.MakeBenCertificate(path, this);
 			}
 			if (report != null)
 			{

@@ -178,7 +178,7 @@ namespace EvviZo
 		/// Loads the template row into TemplateTable. On failure a message is shown and TemplateTable stays an empty
 		/// table, so readers of it return their defaults.
 		/// </summary>
-		private void wtn()
+		private void LoadTemplateTable()
 		{
 			try
 			{
@@ -237,7 +237,7 @@ namespace EvviZo
 		/// HistoryFilterShown flag is set. When b is false, every section is included. Sections that return "" are
 		/// skipped.
 		/// </summary>
-		private string wq(int a, bool b)
+		private string BuildConsultHtml(int a, bool b)
 		{
 			var ret = new System.Text.StringBuilder();
 			// Output order is fixed: HistoryFilterShown[0], [1], [5], [6], [3], [4], then [2], which is not index
@@ -300,7 +300,7 @@ namespace EvviZo
 					}
 					if (!b || this.HistoryFilterShown[5])
 					{
-						string s = this.a(consultProcedureList, consultMemo, a, b);
+						string s = this.BuildActionMemoHtml(consultProcedureList, consultMemo, a, b);
 						if (Operators.CompareString(s, "", false) != 0)
 						{
 							ret.Append(s);
@@ -365,7 +365,7 @@ namespace EvviZo
 		/// character after acil. It then collapses repeated xuu and aahw into ypq. The while loops
 		/// repeat the replacement because a single pass can leave new adjacent pairs.
 		/// </summary>
-		private string wvf(string s0)
+		private string CleanTemplate(string s0)
 		{
 			string s = s0;
 			while (s.IndexOf((string)kk.acik()) > -1)
@@ -390,7 +390,7 @@ namespace EvviZo
 		/// For each of the four headings found, inserts a fragment built from a field, s and b
 		/// right after the last ansu marker that comes before the heading.
 		/// </summary>
-		private void wq(ref string info, string s, int b)
+		private void TagHeadingLinks(ref string info, string s, int b)
 		{
 			int head01 = info.IndexOf((string)kk.abtx());
 			// A heading that is absent, or at index 0, is left unchanged.
@@ -425,7 +425,7 @@ namespace EvviZo
 		/// Removes each of the four heading blocks, from the preceding anrz marker through the
 		/// following ansa marker.
 		/// </summary>
-		private void a(ref string info)
+		private void RemoveHeadingBlocks(ref string info)
 		{
 			int head01 = info.IndexOf((string)kk.abtx());
 			if (head01 > 0)
@@ -462,7 +462,7 @@ namespace EvviZo
 		/// Removes the block around s, from the preceding ansu marker through the following ansv
 		/// marker. Identical copies elsewhere are removed as well.
 		/// </summary>
-		private void a(ref string info, string s)
+		private void RemoveBlock(ref string info, string s)
 		{
 			int head = info.IndexOf(s);
 			if (head > 0)
@@ -477,7 +477,7 @@ namespace EvviZo
 		/// Unlike the overload above, this cuts only the single span found at or after start, using
 		/// the caller's own tags.
 		/// </summary>
-		private void a(ref string info, string s, int start, string foreTag, string afterTag)
+		private void RemoveBlock(ref string info, string s, int start, string foreTag, string afterTag)
 		{
 			int head = info.IndexOf(s, start);
 			if (head > 0)
@@ -492,7 +492,7 @@ namespace EvviZo
 		/// <summary>
 		/// Fills the basic-information template with the patient's values. A null row yields "".
 		/// </summary>
-		private string gq(System.Data.DataRow dr)
+		private string BuildBasicInfoHtml(System.Data.DataRow dr)
 		{
 			// 基本情報
 			if (dr is null)
@@ -515,7 +515,7 @@ namespace EvviZo
 				}
 				// Markers are stripped before the placeholders are filled, so values containing
 				// marker text are not affected.
-				ekarteBody = wvf(ekarteBody);
+				ekarteBody = CleanTemplate(ekarteBody);
 				ekarteBody = ekarteBody.Replace((string)kk.xtt(), "");
 				ekarteBody = ekarteBody.Replace((string)kk.abtp(), "");
 				// 患者属性情報で置き換え
@@ -592,7 +592,7 @@ namespace EvviZo
 		/// Builds the action memo section from the procedure entries and the consultation memo
 		/// rows. Returns "" when neither has content.
 		/// </summary>
-		private string a(List<string> consultProcedureList, System.Data.DataTable consultMemo, int sn, bool print)
+		private string BuildActionMemoHtml(List<string> consultProcedureList, System.Data.DataTable consultMemo, int sn, bool print)
 		{
 			if (consultProcedureList.Count == 0 && consultMemo.Rows.Count == 0)
 			{
@@ -652,7 +652,7 @@ namespace EvviZo
 					Exception ex2 = ex;
 					ProjectData.ClearProjectError();
 				}
-				actionMemo = wvf(actionMemo);
+				actionMemo = CleanTemplate(actionMemo);
 				// The anvy placeholder becomes a tag built from mzi and the record number sn.
 				actionMemo = actionMemo.Replace((string)kk.anvy(), kk.ansp() + this.mzi + kk.aazi() + Conversions.ToString(sn) + kk.anvz());
 				var memo = new System.Text.StringBuilder();

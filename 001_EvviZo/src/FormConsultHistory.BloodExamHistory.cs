@@ -534,7 +534,7 @@ namespace EvviZo
 
 		private void OnGraphRequested(object sender, System.EventArgs e)
 		{
-			this.__n2c624232cdd221771294dfbb(true);
+			this.ShowGraphPanel(true);
 			this.GraphRequested = true;
 			this.TimerGraph.Enabled = true;
 		}

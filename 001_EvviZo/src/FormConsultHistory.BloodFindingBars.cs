@@ -389,12 +389,12 @@ namespace EvviZo
 
 			if (string.IsNullOrEmpty(lowerText) && upperText != (string)kk.ylh() && global::Microsoft.VisualBasic.Information.IsNumeric(upperText))
 			{
-				this.x(value, global::Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(upperText), left, top, grayed);
+				this.DrawSmallUpperLimitBar(value, global::Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(upperText), left, top, grayed);
 				return;
 			}
 			if (lowerText != (string)kk.ylh() && global::Microsoft.VisualBasic.Information.IsNumeric(lowerText) && string.IsNullOrEmpty(upperText))
 			{
-				nak(value, global::Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(lowerText), left, top, grayed);
+				DrawSmallLowerLimitBar(value, global::Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(lowerText), left, top, grayed);
 				return;
 			}
 

@@ -8,7 +8,7 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : global::System.Windows.Forms.Form
 	{
-		private void nak(object value, double limit, int left, int top, bool grayed)
+		private void DrawSmallLowerLimitBar(object value, double limit, int left, int top, bool grayed)
 		{
 			var lowColor = global::System.Drawing.Color.FromArgb(byte.Parse("220"), byte.Parse("220"), byte.Parse("255"));
 			var highColor = global::System.Drawing.Color.FromArgb(byte.Parse("255"), byte.Parse("192"), byte.Parse("192"));
@@ -108,7 +108,7 @@ namespace EvviZo
 			}
 		}
 
-		private void x(object value, double limit, int left, int top, bool grayed)
+		private void DrawSmallUpperLimitBar(object value, double limit, int left, int top, bool grayed)
 		{
 			var lowColor = global::System.Drawing.Color.FromArgb(byte.Parse("220"), byte.Parse("220"), byte.Parse("255"));
 			var highColor = global::System.Drawing.Color.FromArgb(byte.Parse("255"), byte.Parse("192"), byte.Parse("192"));
@@ -413,7 +413,7 @@ namespace EvviZo
 			}
 			else
 			{
-				o();
+				OutputFcrKarte();
 			}
 		}
 
@@ -431,11 +431,11 @@ namespace EvviZo
 
 			if (isOk)
 			{
-				o(selectedDay);
+				OutputFcrKarte(selectedDay);
 			}
 		}
 
-		private void o(string consultDay = null)
+		private void OutputFcrKarte(string consultDay = null)
 		{
 			string FOLDER_PATH_FCR_OUTPUT = global::w.ClinicSettings.GetFcrEKarteOutputPath();
 
@@ -498,7 +498,7 @@ namespace EvviZo
 
 		private void yH(object sender, global::System.EventArgs e)
 		{
-			var dialog = new DialogSysCoordVFile(CurrentKarte.aao, CurrentKarte.c, wqv());
+			var dialog = new DialogSysCoordVFile(CurrentKarte.aao, CurrentKarte.c, GetShownConsultDate());
 			dialog.ShowDialog(this);
 		}
 
@@ -536,7 +536,7 @@ namespace EvviZo
 			}
 		}
 
-		private bool wuo(string key)
+		private bool HasConsultOn(string key)
 		{
 			var exists = false;
 			try
@@ -557,7 +557,7 @@ namespace EvviZo
 			return exists;
 		}
 
-		private bool G(int id)
+		private bool ConsultHistoryExists(int id)
 		{
 			var exists = false;
 			try
@@ -604,7 +604,7 @@ namespace EvviZo
 			return exists;
 		}
 
-		private bool wq(string expected, int id)
+		private bool IsVaccineUnchanged(string expected, int id)
 		{
 			var matches = false;
 			{

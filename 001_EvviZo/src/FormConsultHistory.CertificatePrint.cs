@@ -6,7 +6,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace EvviZo {
     public partial class FormConsultHistory : System.Windows.Forms.Form {
 
-        private bool Q(string value, int examId)
+        private bool IsNyoExamUnchanged(string value, int examId)
         {
             bool matched = false;
             string stored = "";
@@ -59,7 +59,7 @@ namespace EvviZo {
             return result;
         }
 
-        private bool y(int examId)
+        private bool NyoExamExists(int examId)
         {
             bool exists = false;
             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
@@ -99,7 +99,7 @@ namespace EvviZo {
             return result;
         }
 
-        private bool z(string keyValue)
+        private bool HasCommentOn(string keyValue)
         {
             bool exists = false;
             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
@@ -144,7 +144,7 @@ namespace EvviZo {
             return result;
         }
 
-        private bool __n7902699be42c8a8e46fbbb45(string value, int commentId)
+        private bool IsCommentUnchanged(string value, int commentId)
         {
             bool matched = false;
             string stored = "";
@@ -193,7 +193,7 @@ namespace EvviZo {
             return result;
         }
 
-        private bool __n6b86b273ff34fce19d6b804e(int commentId)
+        private bool CommentExists(int commentId)
         {
             bool exists = false;
             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
@@ -234,7 +234,7 @@ namespace EvviZo {
             return result;
         }
 
-        private bool W(string value, int examId)
+        private bool IsBloodExamUnchanged(string value, int examId)
         {
             bool matched = false;
             string stored = "";
@@ -286,7 +286,7 @@ namespace EvviZo {
             return result;
         }
 
-        private bool t(int examId)
+        private bool BloodExamExists(int examId)
         {
             bool exists = false;
             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
@@ -364,7 +364,7 @@ namespace EvviZo {
             return result;
         }
 
-        internal System.Drawing.Printing.Margins nak(System.Drawing.Printing.PrintDocument document, C1.C1Report.C1Report report)
+        internal System.Drawing.Printing.Margins GetCenteringMargins(System.Drawing.Printing.PrintDocument document, C1.C1Report.C1Report report)
         {
 
             double reportWidth = report.Layout.Width;
@@ -391,7 +391,7 @@ namespace EvviZo {
             return result;
         }
 
-        private void a(FormPrintSettingCertificate settings, C1.C1Report.C1Report report, short copies)
+        private void PrintCertificate(FormPrintSettingCertificate settings, C1.C1Report.C1Report report, short copies)
         {
             System.Collections.IEnumerator paperEnumerator = default;
 
@@ -471,7 +471,7 @@ namespace EvviZo {
                         global::w.EtcFunction.Sleep(1000L);
                     }
                 }
-                System.Drawing.Printing.Margins margins = nak(document, report);
+                System.Drawing.Printing.Margins margins = GetCenteringMargins(document, report);
                 document.DefaultPageSettings.Margins = margins;
                 document.PrinterSettings.DefaultPageSettings.Margins = margins;
                 document.PrinterSettings.Copies = copies;
@@ -496,7 +496,7 @@ namespace EvviZo {
             this.Cursor = System.Windows.Forms.Cursors.Default;
         }
 
-        internal void a(DialogPrintSettingBloodCerti settings)
+        internal void PrintBloodCertificate(DialogPrintSettingBloodCerti settings)
         {
 
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoep());
@@ -515,14 +515,14 @@ namespace EvviZo {
                     __nef2d127de37b942baad06145(settings.gex);
                 }
 
-                var report = this.a(reportPath, settings);
+                var report = this.MakeBloodCertificate(reportPath, settings);
                 if (report == null)
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
                 else
                 {
-                    this.a(settings, report);
+                    this.PrintCertificate(settings, report);
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
             }
@@ -578,7 +578,7 @@ namespace EvviZo {
             return result;
         }
 
-        internal void wq(DialogPrintSettingBloodCerti settings)
+        internal void PrintBloodHistoryCertificate(DialogPrintSettingBloodCerti settings)
         {
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoep());
 
@@ -590,20 +590,20 @@ namespace EvviZo {
             else
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                var report = this.gq(reportPath, settings);
+                var report = this.MakeBloodHistoryCertificate(reportPath, settings);
                 if ((report == null))
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
                 else
                 {
-                    this.a(settings, report);
+                    this.PrintCertificate(settings, report);
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
             }
         }
 
-        internal void a(DialogPrintSettingCertiNyoBen settings)
+        internal void PrintBenCertificate(DialogPrintSettingCertiNyoBen settings)
         {
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoie());
             if ((!System.IO.File.Exists(reportPath)))
@@ -614,20 +614,20 @@ namespace EvviZo {
             else
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                var report = this.a(reportPath, settings);
+                var report = this.MakeBenCertificate(reportPath, settings);
                 if ((report == null))
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
                 else
                 {
-                    this.a(settings, report);
+                    this.PrintCertificate(settings, report);
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
             }
         }
 
-        internal C1.C1Report.C1Report a(string reportPath, DialogPrintSettingCertiNyoBen settings)
+        internal C1.C1Report.C1Report MakeBenCertificate(string reportPath, DialogPrintSettingCertiNyoBen settings)
         {
             C1.C1Report.C1Report report = new C1.C1Report.C1Report();
             report.Load(reportPath, global::g.kk.aoib());
@@ -674,7 +674,7 @@ namespace EvviZo {
             }
         }
 
-        internal void wq(DialogPrintSettingCertiNyoBen settings)
+        internal void PrintNyoCertificate(DialogPrintSettingCertiNyoBen settings)
         {
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoie());
 
@@ -686,20 +686,20 @@ namespace EvviZo {
             else
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                var report = this.wq(reportPath, settings);
+                var report = this.MakeNyoCertificate(reportPath, settings);
                 if ((report == null))
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
                 else
                 {
-                    this.a(settings, report);
+                    this.PrintCertificate(settings, report);
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
             }
         }
 
-        internal C1.C1Report.C1Report wq(string reportPath, DialogPrintSettingCertiNyoBen settings)
+        internal C1.C1Report.C1Report MakeNyoCertificate(string reportPath, DialogPrintSettingCertiNyoBen settings)
         {
             C1.C1Report.C1Report report = new C1.C1Report.C1Report();
             report.Load(reportPath, global::g.kk.aoib());
@@ -739,7 +739,7 @@ namespace EvviZo {
                 C1.C1Report.Section detail = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                 int top = default;
                 top = checked(top + 200);
-                C1.C1Report.C1Report subreport = this.a(reportPath, row);
+                C1.C1Report.C1Report subreport = this.CreateHistoryReport(reportPath, row);
                 C1.C1Report.Field field = detail.Fields.Add(global::g.kk.aoic(), "", 0d, (double)top, subreport.Layout.Width, subreport.Sections.Detail.Height);
                 field.Subreport = subreport;
                 detail = null;
@@ -748,7 +748,7 @@ namespace EvviZo {
             return result;
         }
 
-        internal void nak(DialogPrintSettingCertiNyoBen settings)
+        internal void PrintNyoBenCertificate(DialogPrintSettingCertiNyoBen settings)
         {
 
             string reportPath = System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + global::g.kk.aoie());
@@ -761,14 +761,14 @@ namespace EvviZo {
             else
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                var report = this.nak(reportPath, settings);
+                var report = this.MakeExamDataReport(reportPath, settings);
                 if ((report == null))
                 {
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
                 else
                 {
-                    this.a(settings, report);
+                    this.PrintCertificate(settings, report);
                     this.Cursor = System.Windows.Forms.Cursors.Default;
                 }
             }

@@ -59,7 +59,7 @@ namespace EvviZo
 			DataSet_ConsultCommet commentData = new DataSet_ConsultCommet();
 			commentData.consult_id = consultId;
 			commentData.history_id = Conversions.ToInteger(commentRow[(string)g.kk.ahax()]);
-			commentData.comment_date = wqv();
+			commentData.comment_date = GetShownConsultDate();
 			commentData.subject_idx = Conversions.ToInteger(commentRow[(string)g.kk.apgm()]);
 			commentData.subject = Conversions.ToString(commentRow[(string)g.kk.anru()]);
 			commentData.comment = Conversions.ToString(commentRow[(string)g.kk.afvl()]);
@@ -110,12 +110,12 @@ namespace EvviZo
 				DataSet_ConsultCommet commentData = dialog.co_ds;
 
 				bool isReverted = false;
-				if (!__n6b86b273ff34fce19d6b804e(commentData.consult_id))
+				if (!CommentExists(commentData.consult_id))
 				{
 					MessageBox.Show((string)g.kk.apgk(), (string)g.kk.aoex(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					isReverted = true;
 				}
-				else if (Operators.CompareString(commentData.co_update, "", false) != 0 && !__n7902699be42c8a8e46fbbb45(commentData.co_update, commentData.consult_id))
+				else if (Operators.CompareString(commentData.co_update, "", false) != 0 && !IsCommentUnchanged(commentData.co_update, commentData.consult_id))
 				{
 					MessageBox.Show((string)g.kk.apgl(), (string)g.kk.aoex(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					isReverted = true;
@@ -123,7 +123,7 @@ namespace EvviZo
 
 				if (isReverted)
 				{
-					wqk();
+					RefreshConsultDay();
 					wru();
 				}
 				else
@@ -162,7 +162,7 @@ namespace EvviZo
 							((IDisposable)connection).Dispose();
 					}
 
-					wqk();
+					RefreshConsultDay();
 				}
 			}
 		}
@@ -263,11 +263,11 @@ namespace EvviZo
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
-				if (!K(day))
+				if (!EnsureConsultHistory(day))
 				{
 					return;
 				}
-				U(day);
+				OpenVaccineAdd(day);
 				//日付選択
 			}
 			else if (IsNewSetDay)
@@ -288,9 +288,9 @@ namespace EvviZo
 			frm_selectday_va = null;
 			if (isOk)
 			{
-				if (K(selectedDay))
+				if (EnsureConsultHistory(selectedDay))
 				{
-					U(selectedDay);
+					OpenVaccineAdd(selectedDay);
 				}
 			}
 		}
@@ -376,11 +376,11 @@ namespace EvviZo
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
-				if (!K(day))
+				if (!EnsureConsultHistory(day))
 				{
 					return;
 				}
-				U(day);
+				OpenVaccineAdd(day);
 				//日付選択
 			}
 			else if (IsNewSetDay)
@@ -519,12 +519,12 @@ namespace EvviZo
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
-				if (!K(day))
+				if (!EnsureConsultHistory(day))
 				{
 					return;
 				}
 
-				if (wuv(day) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+				if (HasFilariaOn(day) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
 				{
 					return;
 				}
@@ -551,9 +551,9 @@ namespace EvviZo
 
 			if (isOk)
 			{
-				if (K(selectedDay))
+				if (EnsureConsultHistory(selectedDay))
 				{
-					if (wuv(selectedDay) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+					if (HasFilariaOn(selectedDay) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
 					{
 						return;
 					}
@@ -637,12 +637,12 @@ namespace EvviZo
 						{
 							if (Conversions.ToBoolean(row[g.kk.apds() + Conversions.ToString(checked(e.Col - mux + 1)) + g.kk.zrf()]))
 							{
-								a(e);
+								DispThumbnails(e);
 							}
 						}
 						else if ((e.Col == muw ? true : false) && Conversions.ToBoolean(row[(string)g.kk.anum()]))
 						{
-							a(e);
+							DispThumbnails(e);
 						}
 					}
 					catch (Exception)
@@ -667,7 +667,7 @@ namespace EvviZo
 			{
 				System.DateTime today = DateAndTime.Today;
 				string day = today.ToString((string)g.kk.ydn());
-				if (!K(day))
+				if (!EnsureConsultHistory(day))
 				{
 					return;
 				}

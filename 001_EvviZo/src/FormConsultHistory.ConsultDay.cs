@@ -25,7 +25,7 @@ namespace EvviZo
 			ekarteConsultDateLabel.Text = date;
 			if (CurrentKarte != null)
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -34,7 +34,7 @@ namespace EvviZo
 		// exams, comments, prevention) are read on one connection, the exam lists show them, and each
 		// consult is drawn by wq for the screen (not for print); a failure in reading or drawing is
 		// told in a message.
-		private void F(int petId, string date)
+		private void ShowConsultDay(int petId, string date)
 		{
 			ekarteConsultDateLabel.Text = date;
 			List<int> shown = new List<int>();
@@ -55,35 +55,35 @@ namespace EvviZo
 						}
 					}
 					command.Parameters.Clear();
-					a(command, shown);
-					x(command, shown);
-					c(command, shown);
-					wq(command, shown);
-					nak(command, shown);
-					wq(command);
-					nak(command);
-					x(command);
-					c(command);
-					gq(command);
-					F(command);
+					LoadSoapTable(command, shown);
+					LoadTreatTable(command, shown);
+					LoadAnnotationTable(command, shown);
+					LoadConsultSummaryTable(command, shown);
+					LoadEtcExamTable(command, shown);
+					LoadCommentTable(command);
+					LoadBloodExamTable(command);
+					LoadFilaExamTable(command);
+					LoadNekoExamTable(command);
+					LoadNyoExamTable(command);
+					LoadBenExamTable(command);
 					VaccineTable.Clear();
 					FilariaTable.Clear();
 					NomiTable.Clear();
 					KyokenTable.Clear();
-					b(command);
-					Q(command);
-					__n7902699be42c8a8e46fbbb45(command);
-					W(command);
+					LoadVaccineTable(command);
+					LoadFilariaTable(command);
+					LoadNomiTable(command);
+					LoadKyokenTable(command);
 				}
 				FillListGrid(fkGrid, FilaExamTable);
 				FillListGrid(nkGrid, NekoExamTable);
 				FillListGrid(nyGrid, NyoExamTable);
 				FillListGrid(bkGrid, BenExamTable);
-				wtn();
+				LoadTemplateTable();
 				StringBuilder karte = new StringBuilder();
 				foreach (int historyId in shown)
 				{
-					karte.Append(wq(historyId, false));
+					karte.Append(BuildConsultHtml(historyId, false));
 				}
 				dailyWebBrowser.DocumentText = karte.ToString();
 			}
@@ -155,7 +155,7 @@ namespace EvviZo
 		// Gives the pet a consult on the day (K makes it when the day has none) and shows it.
 		private void AddConsultDay(string date)
 		{
-			if (K(date))
+			if (EnsureConsultHistory(date))
 			{
 				ShowConsultDay(date);
 			}
@@ -188,12 +188,12 @@ namespace EvviZo
 				{
 					return;
 				}
-				string date = wqv();
+				string date = GetShownConsultDate();
 				try
 				{
 					foreach (string file in dialog.FileNames)
 					{
-						string name = nak(-1, date, Path.GetFileName(file));
+						string name = MoveToImageFolder(-1, date, Path.GetFileName(file));
 						File.Copy(file, Path.Combine(AttachmentFolder(kind), name));
 					}
 				}
@@ -201,7 +201,7 @@ namespace EvviZo
 				{
 					MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				}
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 

@@ -42,15 +42,15 @@ namespace EvviZo
 
                     ProjectData.ClearProjectError();
                 }
-                s = this.wvf(s);
+                s = this.CleanTemplate(s);
                 s = s.Replace((string)ResourceStrings.ansy(), (string)ResourceStrings.ansp() + SingleRecordPrefix + (string)ResourceStrings.aazi() + Conversions.ToString(consultId) + ((string)ResourceStrings.ansz()));
                 if (expanded)
                 {
-                    this.a(ref s);
+                    this.RemoveHeadingBlocks(ref s);
                 }
                 else
                 {
-                    this.wq(ref s, SoapKind, num);
+                    this.TagHeadingLinks(ref s, SoapKind, num);
                 }
 
                 string str = "";
@@ -130,7 +130,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    s = s.Replace((string)ResourceStrings.ansl(), this.gq(dataRow2));
+                    s = s.Replace((string)ResourceStrings.ansl(), this.BuildBasicInfoHtml(dataRow2));
                     s = s.Replace((string)ResourceStrings.anto(), str5);
                 }
                 if (Operators.CompareString(str6, "", false) != 0)
@@ -365,15 +365,15 @@ namespace EvviZo
                     s = "";
                     ProjectData.ClearProjectError();
                 }
-                s = this.wvf(s);
+                s = this.CleanTemplate(s);
                 s = s.Replace((string)ResourceStrings.anso(), (string)ResourceStrings.ansp() + MultiRecordPrefix + (string)ResourceStrings.aazi() + Conversions.ToString(consultId) + (string)ResourceStrings.ansq());
                 if (expanded)
                 {
-                    this.a(ref s);
+                    this.RemoveHeadingBlocks(ref s);
                 }
                 else
                 {
-                    this.wq(ref s, BlockMarkerC, num);
+                    this.TagHeadingLinks(ref s, BlockMarkerC, num);
                 }
                 string s2;
                 try
@@ -389,7 +389,7 @@ namespace EvviZo
                     s2 = "";
                     ProjectData.ClearProjectError();
                 }
-                s2 = this.wvf(s2);
+                s2 = this.CleanTemplate(s2);
                 StringBuilder stringBuilder = new StringBuilder();
                 DataRow[] array2 = array;
                 int num2 = 0;
@@ -454,7 +454,7 @@ namespace EvviZo
             string text2 = Conversions.ToString(dataRow[(string)ResourceStrings.ansi()]).Replace((string)ResourceStrings.ypq(), (string)ResourceStrings.anrp());
             template = template.Replace((string)ResourceStrings.ansj(), str);
             template = template.Replace((string)ResourceStrings.ansk(), text);
-            template = template.Replace((string)ResourceStrings.ansl(), this.gq(dataRow2));
+            template = template.Replace((string)ResourceStrings.ansl(), this.BuildBasicInfoHtml(dataRow2));
             template = template.Replace((string)ResourceStrings.ansm(), text2);
             return template;
         }
@@ -532,14 +532,14 @@ namespace EvviZo
                     ProjectData.ClearProjectError();
                 }
                 s = s.Replace((string)ResourceStrings.anrs(), (string)ResourceStrings.anrt());
-                s = this.wvf(s);
+                s = this.CleanTemplate(s);
                 if (expanded)
                 {
-                    this.a(ref s);
+                    this.RemoveHeadingBlocks(ref s);
                 }
                 else
                 {
-                    this.wq(ref s, CommentKind, num);
+                    this.TagHeadingLinks(ref s, CommentKind, num);
                 }
                 string text = "";
                 string text2 = "";
@@ -556,10 +556,10 @@ namespace EvviZo
                     int startIndex = s.IndexOf((string)ResourceStrings.anrx());
                     if (startIndex != -1)
                     {
-                        this.a(ref s, (string)ResourceStrings.anry(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
-                        this.a(ref s, (string)ResourceStrings.anrx(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
-                        this.a(ref s, (string)ResourceStrings.ansb(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
-                        this.a(ref s, (string)ResourceStrings.ansc(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
+                        this.RemoveBlock(ref s, (string)ResourceStrings.anry(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
+                        this.RemoveBlock(ref s, (string)ResourceStrings.anrx(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
+                        this.RemoveBlock(ref s, (string)ResourceStrings.ansb(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
+                        this.RemoveBlock(ref s, (string)ResourceStrings.ansc(), startIndex, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
                     }
                 }
                 else
@@ -577,8 +577,8 @@ namespace EvviZo
                     int num2 = s.IndexOf((string)ResourceStrings.ansd());
                     if (num2 != -1)
                     {
-                        this.a(ref s, (string)ResourceStrings.anry(), num2, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
-                        this.a(ref s, (string)ResourceStrings.ansd(), num2, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
+                        this.RemoveBlock(ref s, (string)ResourceStrings.anry(), num2, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
+                        this.RemoveBlock(ref s, (string)ResourceStrings.ansd(), num2, (string)ResourceStrings.anrz(), (string)ResourceStrings.ansa());
                     }
                 }
                 s = s.Replace((string)ResourceStrings.anse(), text6);
@@ -614,14 +614,14 @@ namespace EvviZo
                     s = "";
                     ProjectData.ClearProjectError();
                 }
-                s = this.wvf(s);
+                s = this.CleanTemplate(s);
                 if (expanded)
                 {
-                    this.a(ref s);
+                    this.RemoveHeadingBlocks(ref s);
                 }
                 else
                 {
-                    this.wq(ref s, BlockMarkerD, num);
+                    this.TagHeadingLinks(ref s, BlockMarkerD, num);
                 }
                 string text = Conversions.ToString(dataRow[(string)ResourceStrings.ypb()]);
                 text = text.Replace((string)ResourceStrings.ypq(), (string)ResourceStrings.anrp());
@@ -658,18 +658,18 @@ namespace EvviZo
                     text = "";
                     ProjectData.ClearProjectError();
                 }
-                text = this.wvf(text);
+                text = this.CleanTemplate(text);
                 if (expanded)
                 {
                     text = text.Replace((string)ResourceStrings.anrk(), "");
                 }
                 if (expanded)
                 {
-                    this.a(ref text);
+                    this.RemoveHeadingBlocks(ref text);
                 }
                 else
                 {
-                    this.wq(ref text, BlockMarkerE, num);
+                    this.TagHeadingLinks(ref text, BlockMarkerE, num);
                 }
                 string text2;
                 try
@@ -685,7 +685,7 @@ namespace EvviZo
                     text2 = "";
                     ProjectData.ClearProjectError();
                 }
-                text2 = this.wvf(text2);
+                text2 = this.CleanTemplate(text2);
                 if (expanded)
                 {
                     text2 = text2.Replace((string)ResourceStrings.anrm(), "");
@@ -697,7 +697,7 @@ namespace EvviZo
                 for (; num4 <= num3; num4 = checked(num4 + 1))
                 {
                     DataRow row = array[num4];
-                    stringBuilder.Append(this.a(row, text2, checked(num4 + 1)));
+                    stringBuilder.Append(this.FillNoteTemplate(row, text2, checked(num4 + 1)));
                 }
                 prev = text.Replace((string)ResourceStrings.anrn(), stringBuilder.ToString());
                 result = prev;

@@ -16,18 +16,18 @@ namespace EvviZo
     public partial class FormConsultHistory : System.Windows.Forms.Form
     {
         // フィラリアの詳細クリックイベント
-        private void __n4b227777d4dd1fc61c6f884f(string p_target)
+        private void AddFilaria(string p_target)
         {
-            // The confirmation is asked only when wuv reports true for this target; answering
+            // The confirmation is asked only when HasFilariaOn reports true for this target; answering
             // anything but Yes leaves without backing up or opening the dialog.
-            if (wuv(p_target) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+            if (HasFilariaOn(p_target) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
             {
                 // 何もしない
                 return;
             }
 
             // バックアップ
-            bool flg = K(p_target);
+            bool flg = EnsureConsultHistory(p_target);
             // K must succeed before the dialog opens, so an edit is never started without the
             // prior state saved.
             if (!flg)
@@ -45,23 +45,23 @@ namespace EvviZo
             // cancelled dialog leaves it as it was.
             if (frm1.m_is_registered)
             {
-                F(CurrentKarte.w, p_target);
+                ShowConsultDay(CurrentKarte.w, p_target);
             }
         }
 
         // ノミの詳細クリックイベント
-        private void i(string p_target)
+        private void AddNomi(string p_target)
         {
-            // Same gate as the filaria path: the prompt appears only when wuw is true, and
+            // Same gate as the filaria path: the prompt appears only when HasNomiOn is true, and
             // declining it stops before the backup.
-            if (wuw(p_target) && MessageBox.Show((string)g.kk.anmu(), (string)g.kk.anmv(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+            if (HasNomiOn(p_target) && MessageBox.Show((string)g.kk.anmu(), (string)g.kk.anmv(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
             {
                 // 何もしない
                 return;
             }
 
             // バックアップ
-            bool flg = K(p_target);
+            bool flg = EnsureConsultHistory(p_target);
             if (!flg)
             {
                 return;
@@ -74,25 +74,25 @@ namespace EvviZo
             frm1.ShowDialog(this);
             if (frm1.is_registered)
             {
-                F(CurrentKarte.w, p_target);
+                ShowConsultDay(CurrentKarte.w, p_target);
             }
         }
 
         // 去勢・避妊の詳細クリックイベント
-        private void l(string p_target)
+        private void AddKyoken(string p_target)
         {
             // When this check is true no dialog is opened at all; the user is informed and the
             // target is simply reloaded.
-            if (__n2c624232cdd221771294dfbb(p_target))
+            if (HasKyokenOn(p_target))
             {
                 System.Windows.Forms.MessageBox.Show((string)g.kk.anms(), (string)g.kk.anmt(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information);
                 // 再取得
-                F(CurrentKarte.w, p_target);
+                ShowConsultDay(CurrentKarte.w, p_target);
             }
             else
             {
                 // バックアップ
-                bool flg = K(p_target);
+                bool flg = EnsureConsultHistory(p_target);
                 if (!flg)
                 {
                     return;
@@ -107,13 +107,13 @@ namespace EvviZo
                 // reloaded.
                 if (frm2.exb)
                 {
-                    F(CurrentKarte.w, p_target);
+                    ShowConsultDay(CurrentKarte.w, p_target);
                 }
             }
         }
 
         // 該当来院のワクチンデータ取得
-        private void b(SqlCommand sqlCommand_0)
+        private void LoadVaccineTable(SqlCommand sqlCommand_0)
         {
             try
             {
@@ -135,7 +135,7 @@ namespace EvviZo
         }
 
         // 該当来院のフィラリアデータ取得
-        private void Q(SqlCommand sqlCommand_0)
+        private void LoadFilariaTable(SqlCommand sqlCommand_0)
         {
             try
             {
@@ -151,7 +151,7 @@ namespace EvviZo
         }
 
         // 該当来院のノミデータ取得
-        private void __n7902699be42c8a8e46fbbb45(SqlCommand sqlCommand_0)
+        private void LoadNomiTable(SqlCommand sqlCommand_0)
         {
             try
             {
@@ -167,7 +167,7 @@ namespace EvviZo
         }
 
         // 該当来院の去勢・避妊データ取得
-        private void W(SqlCommand sqlCommand_0)
+        private void LoadKyokenTable(SqlCommand sqlCommand_0)
         {
             try
             {
@@ -183,7 +183,7 @@ namespace EvviZo
         }
 
         // 電子カルテ人体図挿入ダイアログ
-        private bool a(int val1, int val2, string val3)
+        private bool AddSchema(int val1, int val2, string val3)
         {
             bool result = false;
             
@@ -200,7 +200,7 @@ namespace EvviZo
         }
 
         // サムネイル作成
-        private byte[] a(DataRow dsrow, int thumbwidth, int thumbheight)
+        private byte[] MakeThumbnail(DataRow dsrow, int thumbwidth, int thumbheight)
         {
             byte[] b = null;
             Image image0;
@@ -208,7 +208,7 @@ namespace EvviZo
             {
                 // Any failure from here on, including a null image, ends in the catch below and
                 // yields a null result.
-                image0 = this.a(dsrow);
+                image0 = this.MakeAnnotatedImage(dsrow);
 
                 //比率を取得 
                 double ratio = (double)image0.Height / image0.Width;
@@ -310,7 +310,7 @@ namespace EvviZo
         }
 
         // アノテも含めて画像作成
-        private Image a(DataRow val1)
+        private Image MakeAnnotatedImage(DataRow val1)
         {
             // 一時ファイルパス
             string tempfilepath = Path.GetTempPath() + g.kk.anhc();
@@ -469,7 +469,7 @@ namespace EvviZo
         }
 
         // データ格納 HISTORY_ID抽出してそれを使って格納する
-        private void x(SqlCommand sqlCommand_0, List<int> val2)
+        private void LoadTreatTable(SqlCommand sqlCommand_0, List<int> val2)
         {
             // 来院履歴が無い場合、処理しない
             if (val2.Count == 0)
@@ -545,7 +545,7 @@ namespace EvviZo
         }
 
         // EkarteDataAnnotation格納 HISTORY_ID抽出してそれを使って格納する
-        private void c(SqlCommand sqlCommand_0, List<int> val2)
+        private void LoadAnnotationTable(SqlCommand sqlCommand_0, List<int> val2)
         {
             // 来院履歴が無い場合、処理しない
             if (val2.Count == 0)
@@ -598,7 +598,7 @@ namespace EvviZo
             }
             else if (Operators.CompareString(p_target, CertificateLink, false) == 0)
             {
-                nao(p_row);
+                OpenAnnotationPrintSetting(p_row);
             }
         }
 
@@ -608,7 +608,7 @@ namespace EvviZo
         }
 
         // 印刷設定を開く
-        private void nao(int p_row)
+        private void OpenAnnotationPrintSetting(int p_row)
         {
             // The print settings open only with a valid license; the flag passed asks the check to
             // report to the user.
@@ -643,7 +643,7 @@ namespace EvviZo
         }
 
         // 一時ファイルをImageImageフォルダにMoveして、ファイル名を返す
-        private string nak(int val1, string val2, string val3)
+        private string MoveToImageFolder(int val1, string val2, string val3)
         {
             string result = "";
 
@@ -655,7 +655,7 @@ namespace EvviZo
                 {
                     // An id of -1 means a new entry; the next id is taken from the open history
                     // form.
-                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.a(CurrentKarte.w, val2);
+                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.GetNextImageId(CurrentKarte.w, val2);
                 }
 
                 // 同じ来院の場合を想定して既存があるか確認する
@@ -744,7 +744,7 @@ namespace EvviZo
         }
 
         // 左矢印を描画するイベント
-        private void X(object sender, PaintEventArgs e)
+        private void LeftArrowButton_Paint(object sender, PaintEventArgs e)
         {
             Button myButton = (Button)sender;
             // The triangle sits inside a 5-pixel margin; the left arrow is shifted 2 pixels
@@ -772,7 +772,7 @@ namespace EvviZo
         }
 
         // 右矢印を描画するイベント
-        private void N(object sender, PaintEventArgs e)
+        private void RightArrowButton_Paint(object sender, PaintEventArgs e)
         {
             Button myButton = (Button)sender;
             int margin = 5;

@@ -316,8 +316,8 @@ namespace EvviZo
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler eventHandler = new global::System.EventHandler(this.nbz);
-				global::System.EventHandler eventHandler2 = new global::System.EventHandler(this.nby);
+				global::System.EventHandler eventHandler = new global::System.EventHandler(this.HideTagTooltip);
+				global::System.EventHandler eventHandler2 = new global::System.EventHandler(this.ShowTagTooltip);
 				bool flag = this.mrt != null;
 				if (flag)
 				{
@@ -345,8 +345,8 @@ namespace EvviZo
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler eventHandler = new global::System.EventHandler(this.nbz);
-				global::System.EventHandler eventHandler2 = new global::System.EventHandler(this.nby);
+				global::System.EventHandler eventHandler = new global::System.EventHandler(this.HideTagTooltip);
+				global::System.EventHandler eventHandler2 = new global::System.EventHandler(this.ShowTagTooltip);
 				bool flag = this.mrv != null;
 				if (flag)
 				{
@@ -919,7 +919,7 @@ namespace EvviZo
 			}
 		}
 
-		private void V(global::C1.Win.C1FlexGrid.C1FlexGrid grid)
+		private void SetGridColors(global::C1.Win.C1FlexGrid.C1FlexGrid grid)
 		{
 			grid.Styles.Fixed.BackColor = global::w.ac.colorB4;
 			grid.Styles.Fixed.ForeColor = Color.White;
@@ -972,7 +972,7 @@ namespace EvviZo
 			}
 		}
 
-		private void zR(object sender, EventArgs e)
+		private void OnFormHiding(object sender, EventArgs e)
 		{
 			FormConsultHistory.FormHidingEventHandler formHidingEventHandler = this.FormHidingEvent;
 			bool flag = formHidingEventHandler != null;
@@ -1036,7 +1036,7 @@ namespace EvviZo
 			return this.ExistsConsultHistory(pet_id, target_date);
 		}
 
-		private bool a(string searchText, string targetDate)
+		private bool HasConsultItemOn(string searchText, string targetDate)
 		{
 			bool result = false;
 			try

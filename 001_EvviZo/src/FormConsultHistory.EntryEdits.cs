@@ -42,8 +42,8 @@ namespace EvviZo
 					{
 						if (cn != null) ((System.IDisposable) cn).Dispose();
 					}
-					this.a(VitalData);
-					wsh();
+					this.DispThumbnails(VitalData);
+					RefreshConsultDay();
 				}
 			}
 		}
@@ -284,7 +284,7 @@ namespace EvviZo
 			{
 				EvviZo.DialogFilariaAddEdit dialogFilariaAddEdit =
 						(EvviZo.DialogFilariaAddEdit) sender;
-				int num = this.a(dialogFilariaAddEdit);
+				int num = this.SaveFilariaEntry(dialogFilariaAddEdit);
 				bool flag = num != -1 && dialogFilariaAddEdit.dmz;
 				if (flag)
 				{
@@ -376,7 +376,7 @@ namespace EvviZo
 			{
 				EvviZo.DialogNomiAddEdit dialogNomiAddEdit =
 						(EvviZo.DialogNomiAddEdit) sender;
-				this.a(dialogNomiAddEdit);
+				this.SaveNomiEntry(dialogNomiAddEdit);
 			}
 			catch (System.Exception ex)
 			{
@@ -423,7 +423,7 @@ namespace EvviZo
 					if (sqlDataAdapter != null) ((System.IDisposable) sqlDataAdapter).Dispose();
 				}
 				System.Data.DataRow dataRow = dataTable.Rows[0];
-				string fascd = wqv();
+				string fascd = GetShownConsultDate();
 				string @string = Conversions.ToString(dataRow[(string) kk.ajjb()]);
 				string string2 = Conversions.ToString(dataRow[(string) kk.abct()]);
 				frm_nomi_edit = new EvviZo.DialogNomiAddEdit(CurrentKarte, dataRow, false);
@@ -455,7 +455,7 @@ namespace EvviZo
 			{
 				EvviZo.DialogKyokenAddEdit dialogKyokenAddEdit =
 						(EvviZo.DialogKyokenAddEdit) sender;
-				int num = this.a(dialogKyokenAddEdit);
+				int num = this.SaveKyokenEntry(dialogKyokenAddEdit);
 				bool flag = num != -1 && dialogKyokenAddEdit.exx;
 				if (flag)
 				{
@@ -623,17 +623,17 @@ namespace EvviZo
 					(EvviZo.DialogFilariaExamAdd) sender;
 			if (dialogFilariaExamAdd.m_is_regist)
 			{
-				bool flag = v(dialogFilariaExamAdd.m_fila_exam_date);
+				bool flag = HasFilaExamOn(dialogFilariaExamAdd.m_fila_exam_date);
 				if (flag)
 				{
 					System.Windows.Forms.MessageBox.Show((string) kk.apkv(),
 							(string) kk.annx(), System.Windows.Forms.MessageBoxButtons.OK,
 							System.Windows.Forms.MessageBoxIcon.Asterisk);
-					wqk();
+					RefreshConsultDay();
 				}
 				else
 				{
-					int num = this.a(dialogFilariaExamAdd);
+					int num = this.SaveFilaExamEntry(dialogFilariaExamAdd);
 					bool flag2 = num != -1;
 					if (flag2)
 					{
@@ -668,17 +668,17 @@ namespace EvviZo
 			bool is_registered = dialogNekoExamAdd.is_registered;
 			if (is_registered)
 			{
-				bool flag = G(dialogNekoExamAdd.neko_exam_date);
+				bool flag = HasNekoExamOn(dialogNekoExamAdd.neko_exam_date);
 				if (flag)
 				{
 					System.Windows.Forms.MessageBox.Show((string) kk.apkt(),
 							(string) kk.annv(), System.Windows.Forms.MessageBoxButtons.OK,
 							System.Windows.Forms.MessageBoxIcon.Asterisk);
-					wqk();
+					RefreshConsultDay();
 				}
 				else
 				{
-					int num = this.a(dialogNekoExamAdd);
+					int num = this.SaveNekoExamEntry(dialogNekoExamAdd);
 					bool flag2 = num != -1;
 					if (flag2)
 					{
@@ -730,7 +730,7 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int kensa_id = Conversions.ToInteger(control.Tag);
-				string par_cd = wqv();
+				string par_cd = GetShownConsultDate();
 				frm_kensa_addedit = new EvviZo.DialogKensaAddEdit(par_cd, CurrentKarte,
 						kensa_id);
 				frm_kensa_addedit.ShowDialog(this);
@@ -755,7 +755,7 @@ namespace EvviZo
 			bool is_registered = dialogNyoExamAddEdit.is_registered;
 			if (is_registered)
 			{
-				int num = this.a(dialogNyoExamAddEdit);
+				int num = this.SaveNyoExamEntry(dialogNyoExamAddEdit);
 				bool flag = num != -1;
 				if (flag)
 				{

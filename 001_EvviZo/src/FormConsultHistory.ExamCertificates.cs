@@ -17,7 +17,7 @@ namespace EvviZo
 		/// Returns ids in the order of the query's result rows, one per row. The first id gets no
 		/// separator, so the list has none at its start, for example "3" then ",7" gives "3,7".
 		/// </summary>
-		private List<int> wut(List<int> ids)
+		private List<int> OrderBloodExamIds(List<int> ids)
 		{
 			List<int> list = new List<int>();
 			StringBuilder query = new StringBuilder();
@@ -63,7 +63,7 @@ namespace EvviZo
 		/// Returns "" when no record exists. Otherwise a boolean column on the record chooses
 		/// between the two certificate layouts, c and x.
 		/// </summary>
-		private string wvj(int examId)
+		private string BuildFilaExamHtml(int examId)
 		{
 			string result = "";
 			try
@@ -90,11 +90,11 @@ namespace EvviZo
 					DataRow row = dataTable.Rows[0];
 					if (Conversions.ToBoolean(row[(string)g.kk.ackx()]))
 					{
-						result = c(examId, row);
+						result = BuildFilaExamValuesHtml(examId, row);
 					}
 					else
 					{
-						result = x(examId, row);
+						result = BuildFilaExamItemsHtml(examId, row);
 					}
 				}
 				finally
@@ -110,7 +110,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private string x(int examId, DataRow row)
+		private string BuildFilaExamItemsHtml(int examId, DataRow row)
 		{
 			string template = "";
 			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aoeg() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -128,7 +128,7 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			string items = "";
 			string remarks = "";
 			// Each checked flag adds one item name. The separator is used only when items is
@@ -172,7 +172,7 @@ namespace EvviZo
 			return template;
 		}
 
-		private string c(int examId, DataRow row)
+		private string BuildFilaExamValuesHtml(int examId, DataRow row)
 		{
 			string template = "";
 			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -190,7 +190,7 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			// Null columns become "", so the label prefix is still printed with nothing after it.
 			string firstValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.ackz()])) ? "" : Conversions.ToString(row[(string)g.kk.ackz()]));
 			string secondValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.aclb()])) ? "" : Conversions.ToString(row[(string)g.kk.aclb()]));
@@ -241,16 +241,16 @@ namespace EvviZo
 			}
 			string message = "";
 			// The record check runs only after the licence check passes. On failure the message
-			// comes back from a(...) and is shown, then wsh() runs and nothing is printed.
+			// comes back from CheckRequestState(...) and is shown, then RefreshConsultDay() runs and nothing is printed.
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqo(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			// wqd() runs before the exam id is passed on, so it is called only once the check
+			// ReloadFilaExamTable() runs before the exam id is passed on, so it is called only once the check
 			// above has passed.
-			wqd();
+			ReloadFilaExamTable();
 			OpenFilaExamEdit(examId);
 		}
 
@@ -264,7 +264,7 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqm(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqn();
@@ -274,7 +274,7 @@ namespace EvviZo
 			this.exportMemoMainLogic(title, kind, examId);
 		}
 
-		private string wvl(int examId)
+		private string BuildNekoExamHtml(int examId)
 		{
 			DataTable dataTable = new DataTable();
 			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.ConnectionString1);
@@ -313,7 +313,7 @@ namespace EvviZo
 						((IDisposable)templateAdapter).Dispose();
 					}
 				}
-				template = wvf(template);
+				template = CleanTemplate(template);
 				DataRow row = dataTable.Rows[0];
 				string firstValue = "";
 				string secondValue = "";
@@ -368,8 +368,8 @@ namespace EvviZo
 				return;
 			}
 			this.NekoExamId = examId;
-			wqi();
-			// The lookup reads the cached table filled by wqi(), so wqi() must run first. The
+			ReloadNekoExamTable();
+			// The lookup reads the cached table filled by ReloadNekoExamTable(), so ReloadNekoExamTable() must run first. The
 			// dialog opens only when a row matches the id.
 			DataRow[] rows = this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(this.NekoExamId));
 			if (rows.Length > 0)
@@ -395,11 +395,11 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqk(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			wqi();
-			// [0] throws if no row matches. This relies on the preceding a(...) check and wqi()
+			ReloadNekoExamTable();
+			// [0] throws if no row matches. This relies on the preceding CheckRequestState(...) check and ReloadNekoExamTable()
 			// reload having confirmed that the record exists.
 			this.OpenNekoExamEdit(this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
 		}
@@ -414,7 +414,7 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqi(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqj();
@@ -426,7 +426,7 @@ namespace EvviZo
 		/// The template is read once, and each id gets its own block in list order. An empty list
 		/// still queries the template and returns "".
 		/// </summary>
-		private string wq(List<int> ids)
+		private string BuildNyoExamsHtml(List<int> ids)
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
@@ -445,12 +445,12 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// NyoExamKind selects the first table branch in wq(int, string, string).
-				builder.Append(this.wq(examId, this.NyoExamKind, template));
+				// NyoExamKind selects the first table branch in BuildNyoBenExamHtml.
+				builder.Append(this.BuildNyoBenExamHtml(examId, this.NyoExamKind, template));
 			}
 			return builder.ToString();
 		}
@@ -502,10 +502,10 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqh(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			wqo();
+			ReloadNyoExamTable();
 			OpenNyoExamEdit(examId);
 		}
 
@@ -519,7 +519,7 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqf(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqg();
@@ -527,7 +527,7 @@ namespace EvviZo
 			this.exportMemoMainLogic(title, kind, examId);
 		}
 
-		private string nak(List<int> ids)
+		private string BuildBenExamsHtml(List<int> ids)
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
@@ -546,12 +546,12 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// BenExamKind selects the second table branch in wq(int, string, string).
-				builder.Append(this.wq(examId, this.BenExamKind, template));
+				// BenExamKind selects the second table branch in BuildNyoBenExamHtml.
+				builder.Append(this.BuildNyoBenExamHtml(examId, this.BenExamKind, template));
 			}
 			return builder.ToString();
 		}
@@ -601,10 +601,10 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqe(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			wqq();
+			ReloadBenExamTable();
 			this.OpenBenExamEdit(examId);
 		}
 
@@ -618,7 +618,7 @@ namespace EvviZo
 			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqc(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqd();
@@ -632,7 +632,7 @@ namespace EvviZo
 		/// nor BenExamKind reads no record and gets a fixed title and judgement. Strings are immutable, so
 		/// the caller's template is left unchanged and can be reused for every id.
 		/// </summary>
-		private string wq(int examId, string kind, string template)
+		private string BuildNyoBenExamHtml(int examId, string kind, string template)
 		{
 			DataTable dataTable = new DataTable();
 			string title = "";
@@ -764,7 +764,7 @@ namespace EvviZo
 			// Lists of one id skip the reordering helper, because there is nothing to reorder.
 			if (firstIds.Count > 1)
 			{
-				firstIds = this.wvw(firstIds);
+				firstIds = this.getVvpCode(firstIds);
 			}
 			for (int i = 0; i < keys.Count; i++)
 			{
@@ -775,7 +775,7 @@ namespace EvviZo
 			}
 			if (secondIds.Count > 1)
 			{
-				secondIds = this.wvy(secondIds);
+				secondIds = this.getPhpCode(secondIds);
 			}
 			for (int i = 0; i < keys.Count; i++)
 			{
@@ -786,7 +786,7 @@ namespace EvviZo
 			}
 			if (thirdIds.Count > 1)
 			{
-				thirdIds = this.x(thirdIds);
+				thirdIds = this.getPinCode(thirdIds);
 			}
 			for (int i = 0; i < keys.Count; i++)
 			{
@@ -819,7 +819,7 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			StringBuilder body = new StringBuilder();
 			string itemTemplate = "";
 			SqlDataAdapter itemAdapter = new SqlDataAdapter((string)g.kk.aodx() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -839,7 +839,7 @@ namespace EvviZo
 			// The outer template and the per-item template are loaded separately. Every group
 			// fills the item template, and the joined result replaces one placeholder in the outer
 			// template.
-			itemTemplate = wvf(itemTemplate);
+			itemTemplate = CleanTemplate(itemTemplate);
 			if (firstIds.Count > 0)
 			{
 				body.Append(this.a(firstIds, itemTemplate));

@@ -18,7 +18,7 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : Form
 	{
-		private string a(DialogKensaAddEdit _entity, int _dayid)
+		private string BuildBloodExamSql(DialogKensaAddEdit _entity, int _dayid)
 		{
 			string kensa_time = _entity.kensa_time;
 			string kensa_age = _entity.kensa_age;
@@ -93,7 +93,7 @@ namespace EvviZo
 			return stringBuilder.ToString();
 		}
 
-		private string a(DialogFilariaExamAdd _entity, int _dayid)
+		private string BuildFilaExamSql(DialogFilariaExamAdd _entity, int _dayid)
 		{
 			DataSet_FilaExam doz = _entity.doz;
 			StringBuilder stringBuilder = new StringBuilder();
@@ -171,7 +171,7 @@ namespace EvviZo
 			return stringBuilder.ToString();
 		}
 
-		private string a(DialogNekoExamAdd _entity, int _dayid)
+		private string BuildNekoExamSql(DialogNekoExamAdd _entity, int _dayid)
 		{
 			string neko_exam_date = _entity.neko_exam_date;
 			string text = _entity.result_FIV;
@@ -241,7 +241,7 @@ namespace EvviZo
 			return stringBuilder.ToString();
 		}
 
-		private void a(object iView)
+		private void DispThumbnails(object iView)
 		{
 			try
 			{
@@ -277,7 +277,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(DataRow iROW, ThumbnailFrame iDTL)
+		private void ShowThumbnail(DataRow iROW, ThumbnailFrame iDTL)
 		{
 			try
 			{
@@ -304,11 +304,11 @@ namespace EvviZo
 					string text3 = text2;
 					if (Operators.CompareString(text3, global::g.kk.ynu(), false) == 0)
 					{
-						x(iROW, iDTL);
+						ShowImageThumbnail(iROW, iDTL);
 					}
 					else if (Operators.CompareString(text3, global::g.kk.ynt(), false) == 0)
 					{
-						a(global::w.ac.PATH_DATA_TREATMENT_DIR + global::g.kk.aaqx() + Conversions.ToString(iROW[global::g.kk.aaqu()]), iDTL);
+						ShowPdfThumbnail(global::w.ac.PATH_DATA_TREATMENT_DIR + global::g.kk.aaqx() + Conversions.ToString(iROW[global::g.kk.aaqu()]), iDTL);
 					}
 					else if (Operators.CompareString(text3, global::g.kk.ynv(), false) == 0)
 					{
@@ -340,7 +340,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(string iPath, ThumbnailFrame iDtl)
+		private void ShowPdfThumbnail(string iPath, ThumbnailFrame iDtl)
 		{
 			if (File.Exists(iPath))
 			{
@@ -461,17 +461,17 @@ namespace EvviZo
 			}
 		}
 
-		private void p(string _convSwStr)
+		private void ShowAttachmentsOfKind(string _convSwStr)
 		{
-			wtj();
-			wtf();
+			StopLoadThread();
+			ClearImagePageLabels();
 			try
 			{
 				AttachmentList.Clear();
 				if (Operators.CompareString(_convSwStr, "", false) != 0)
 				{
 					AttachmentList.AddRange(wup(_convSwStr));
-					a(AttachmentList);
+					DispThumbnails(AttachmentList);
 				}
 			}
 			catch (Exception ex)
@@ -482,10 +482,10 @@ namespace EvviZo
 			}
 		}
 
-		private void wth()
+		private void ShowAllAttachments()
 		{
-			wtj();
-			wtf();
+			StopLoadThread();
+			ClearImagePageLabels();
 			try
 			{
 				AttachmentList.Clear();
@@ -495,7 +495,7 @@ namespace EvviZo
 					DataRow item = array[i];
 					AttachmentList.Add(item);
 				}
-				a(AttachmentList);
+				DispThumbnails(AttachmentList);
 			}
 			catch (Exception ex)
 			{

@@ -739,13 +739,13 @@ namespace EvviZo
                 var dialog = (DialogKensaAddEdit)sender;
                 if (dialog.is_registered)
                 {
-                    int rowIndex = form.wum(dialog);
+                    int rowIndex = form.SaveBloodExamEntry(dialog);
                     if (rowIndex != -1)
                     {
                         if (dialog.esj)
                         {
                             dialog.Visible = false;
-                            form.wwe(rowIndex, dialog.esk);
+                            form.OpenBloodExamCertificateSetting(rowIndex);
                         }
                     }
 
@@ -757,7 +757,7 @@ namespace EvviZo
                     string kensaKey = dialog.kensadata.a;
                     if (form.wug(kensaId, kensaKey))
                     {
-                        form.a(dialog);
+                        form.SaveBloodExamEdit(dialog);
                     }
                 }
             }

@@ -140,7 +140,7 @@ namespace EvviZo
 			// screen) set to the karte's customer.
 			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
-			zR(sender, e);
+			OnFormHiding(sender, e);
 		}
 
 		private void BtnDetail_Clicked(object sender, EventArgs e)
@@ -245,7 +245,7 @@ namespace EvviZo
 			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(historyId, date, CurrentCustomer, CurrentKarte, 0, row);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -260,7 +260,7 @@ namespace EvviZo
 			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(row);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
+				ShowConsultDay(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
 			}
 		}
 
@@ -330,7 +330,7 @@ namespace EvviZo
 				MessageBox.Show("処置・処方を削除できませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
-			F(CurrentKarte.w, date);
+			ShowConsultDay(CurrentKarte.w, date);
 		}
 
 		private void DeleteSoapButton_Click(object sender, EventArgs e)
@@ -558,13 +558,13 @@ namespace EvviZo
 		private void dispHistoryRadio_Click(object sender, EventArgs e)
 		{
 			// The karte of the day is shown again, now with the consults before it.
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
 		private void dispOneRadio_Click(object sender, EventArgs e)
 		{
 			// The karte of the day is shown again, now alone.
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
 		private void dp(object sender, EventArgs e)
@@ -580,13 +580,13 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			System.Data.DataRow[] comments = CommentTable == null ? new System.Data.DataRow[0] : CommentTable.Select((string)global::g.kk.ahbi() + " = '" + date.Replace("'", "''") + "'");
 			if (comments.Length > 0)
 			{
 				if (EditConsultComment(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(comments[0][0])))
 				{
-					F(CurrentKarte.w, date);
+					ShowConsultDay(CurrentKarte.w, date);
 				}
 				return;
 			}
@@ -594,7 +594,7 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 			if (dialog.is_registered && AddConsultComment(dialog.co_ds))
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -605,7 +605,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			AddConsultDay(wqv());
+			AddConsultDay(GetShownConsultDate());
 		}
 
 		private void ekarteAddConsultTodayButton_Click(object sender, EventArgs e)
@@ -690,23 +690,23 @@ namespace EvviZo
 			}
 			if (radio == ekarteImgDataAllRadio)
 			{
-				wth();
+				ShowAllAttachments();
 			}
 			else if (radio == ekarteImgDataImgRadio)
 			{
-				p(Texts.InfoImg);
+				ShowAttachmentsOfKind(Texts.InfoImg);
 			}
 			else if (radio == ekarteImgDataPdfRadio)
 			{
-				p(Texts.InfoPdf);
+				ShowAttachmentsOfKind(Texts.InfoPdf);
 			}
 			else if (radio == ekarteImgDataSchemaRadio)
 			{
-				p(Texts.InfoMemo);
+				ShowAttachmentsOfKind(Texts.InfoMemo);
 			}
 			else if (radio == ekarteImgDataMovieRadio)
 			{
-				p(Texts.InfoMov);
+				ShowAttachmentsOfKind(Texts.InfoMov);
 			}
 			// The image list (画像一覧) of the pet is read again.
 			if (CurrentKarte != null)
@@ -723,23 +723,23 @@ namespace EvviZo
 		private void ekarteKensaComboBox_SelectionChangeCommitted(object sender, EventArgs e)
 		{
 			// The chosen exam is added to the consult day the e-karte shows.
-			string day = wqv();
+			string day = GetShownConsultDate();
 			switch (ekarteKensaComboBox.SelectedIndex)
 			{
 				case 0:
-					Z(day);
+					AddBloodExam(day);
 					break;
 				case 1:
-					I(day);
+					AddFilaExam(day);
 					break;
 				case 2:
-					Y(day);
+					AddNekoExam(day);
 					break;
 				case 3:
-					n(day);
+					AddNyoExam(day);
 					break;
 				case 4:
-					k(day);
+					AddBenExam(day);
 					break;
 			}
 		}
@@ -750,11 +750,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(CurrentKarte.w, date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -764,11 +764,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(CurrentKarte.w, FindHistoryId(CurrentKarte.w, date), date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -783,10 +783,10 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			if (a(FindHistoryId(CurrentKarte.w, date), CurrentKarte.w, date))
+			string date = GetShownConsultDate();
+			if (AddSchema(FindHistoryId(CurrentKarte.w, date), CurrentKarte.w, date))
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -796,11 +796,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(CurrentKarte.w, FindHistoryId(CurrentKarte.w, date));
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -812,7 +812,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (SaveSpec(0, FindHistoryId(CurrentKarte.w, wqv())))
+			if (SaveSpec(0, FindHistoryId(CurrentKarte.w, GetShownConsultDate())))
 			{
 				ShowSpecList();
 			}
@@ -870,17 +870,17 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, CurrentCustomer, CurrentKarte, 0);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(CurrentKarte.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
 		private void ekarteViewerButton_Click(object sender, EventArgs e)
 		{
-			nbt(sender, e);
+			OpenLinkedViewer(sender, e);
 		}
 
 		private void ekarteYobouAddDropDownButton_Click(object sender, EventArgs e)
@@ -891,23 +891,23 @@ namespace EvviZo
 		private void ekarteYobouComboBox_SelectionChangeCommitted(object sender, EventArgs e)
 		{
 			// The chosen prevention is added to the consult day the e-karte shows.
-			string day = wqv();
+			string day = GetShownConsultDate();
 			switch (ekarteYobouComboBox.SelectedIndex)
 			{
 				case 0:
-					if (K(day))
+					if (EnsureConsultHistory(day))
 					{
-						U(day);
+						OpenVaccineAdd(day);
 					}
 					break;
 				case 1:
-					__n4b227777d4dd1fc61c6f884f(day);
+					AddFilaria(day);
 					break;
 				case 2:
-					i(day);
+					AddNomi(day);
 					break;
 				case 3:
-					l(day);
+					AddKyoken(day);
 					break;
 			}
 		}
@@ -999,19 +999,19 @@ namespace EvviZo
 		{
 			if (imageDataAllRadio.Checked)
 			{
-				wth();
+				ShowAllAttachments();
 			}
 			else if (imageDataImgRadio.Checked)
 			{
-				p(Texts.InfoImg);
+				ShowAttachmentsOfKind(Texts.InfoImg);
 			}
 			else if (imageDataPdfRadio.Checked)
 			{
-				p(Texts.InfoPdf);
+				ShowAttachmentsOfKind(Texts.InfoPdf);
 			}
 			else if (imageDataMovieRadio.Checked)
 			{
-				p(Texts.InfoMov);
+				ShowAttachmentsOfKind(Texts.InfoMov);
 			}
 		}
 
@@ -1025,7 +1025,7 @@ namespace EvviZo
 
 		private void kngraphCloseButton_Click(object sender, EventArgs e)
 		{
-			__n2c624232cdd221771294dfbb(false);
+			ShowGraphPanel(false);
 		}
 
 		private void kyDelButton_Click(object sender, EventArgs e)
@@ -1045,7 +1045,7 @@ namespace EvviZo
 				selectDay.Dispose();
 				if (isOk)
 				{
-					l(selectedDay);
+					AddKyoken(selectedDay);
 				}
 			};
 			frm_selectday_ky.Show();
@@ -1258,7 +1258,7 @@ namespace EvviZo
 					HistoryFilterShown[i] = true;
 				}
 			}
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
 		private void y7(object sender, EventArgs e)
@@ -1356,7 +1356,7 @@ namespace EvviZo
 			else if (kind == BloodExamKind)
 			{
 				// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
-				HandleBloodExamLink(link, id, wqv());
+				HandleBloodExamLink(link, id, GetShownConsultDate());
 			}
 			else if (kind == FilaExamKind)
 			{
@@ -1458,7 +1458,7 @@ namespace EvviZo
 		private void G(object sender, FormClosedEventArgs e)
 		{
 			// The filaria list may have changed records: the day shown is read again.
-			wqk();
+			RefreshConsultDay();
 		}
 
 		private void H(object sender, FormClosingEventArgs e)
@@ -1497,7 +1497,7 @@ namespace EvviZo
 			items.Dispose();
 			if (choice == Microsoft.VisualBasic.Strings.Right((string)global::g.kk.zaf(), 1))
 			{
-				o();
+				OutputFcrKarte();
 			}
 			else if (choice == Microsoft.VisualBasic.Strings.Right((string)global::g.kk.zag(), 1))
 			{
@@ -1555,7 +1555,7 @@ namespace EvviZo
 		private void h(object sender, FormClosedEventArgs e)
 		{
 			// The vaccine list may have changed records: the day shown is read again.
-			wqk();
+			RefreshConsultDay();
 		}
 
 		private void __n2c624232cdd221771294dfbb(object sender, FormClosingEventArgs e)
@@ -1580,7 +1580,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			using (DialogConsultHistoryDelete confirm = new DialogConsultHistoryDelete(date))
 			{
 				if (confirm.ShowDialog(this) != DialogResult.Yes)
@@ -1611,7 +1611,7 @@ namespace EvviZo
 		private void BRecheck_Click(object sender, EventArgs e)
 		{
 			// The karte of the day shown is read again.
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
 		private void wq(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)

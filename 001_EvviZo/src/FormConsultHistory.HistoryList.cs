@@ -207,7 +207,7 @@ namespace EvviZo
 			}
 			else
 			{
-				result = x(date);
+				result = GetHistoryId(date);
 			}
 			return result;
 		}

@@ -5248,8 +5248,8 @@ namespace EvviZo
 			mru.Location = new Point(918, 5992);
 			mru.Name = "mru";
 			mru.Size = new Size(64, 64);
-			mru.MouseLeave += nbz;
-			mru.MouseEnter += nby;
+			mru.MouseLeave += HideTagTooltip;
+			mru.MouseEnter += ShowTagTooltip;
 			// 
 			// msq
 			// 

@@ -13,7 +13,7 @@ namespace EvviZo
 {
     public partial class FormConsultHistory : Form
     {
-        private string a(DataRow dr, string Comment, int MaxLen)
+        private string FillNoteTemplate(DataRow dr, string Comment, int MaxLen)
         {
             string Adoctor = Conversions.ToString(dr[global::g.kk.ahbq()]);
             string Vdoctor = "";
@@ -127,7 +127,7 @@ namespace EvviZo
 
                 case var case3 when case3 == DeleteLink:
                     {
-                        __n7902699be42c8a8e46fbbb45(hakenIndex, miruTermed);
+                        DeleteBloodExam(hakenIndex);
                         break;
                     }
             }
@@ -379,7 +379,7 @@ namespace EvviZo
             }
         }
 
-        private void a(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void LoadSoapTable(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)
@@ -481,7 +481,7 @@ namespace EvviZo
                         global::w.EtcFunction.ShowNotice(global::g.kk.anoy(), global::EvviZo.My.MyProject.Forms.MDIParentStart);
 
                         // データ取得
-                        F(CurrentKarte.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
+                        ShowConsultDay(CurrentKarte.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
                     }
                     catch (Exception ex)
                     {
@@ -496,7 +496,7 @@ namespace EvviZo
             }
         }
 
-        private void wq(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void LoadConsultSummaryTable(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)
@@ -555,7 +555,7 @@ namespace EvviZo
         /// コメント情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void wq(SqlCommand sql_cmd)
+        private void LoadCommentTable(SqlCommand sql_cmd)
         {
             try
             {
@@ -597,29 +597,29 @@ namespace EvviZo
             }
         }
 
-        private void Z(string haqrdno)
+        private void AddBloodExam(string haqrdno)
         {
-            if (!K(haqrdno))
+            if (!EnsureConsultHistory(haqrdno))
                 return;
             var sm_kensa = new DialogKensaAddEdit(haqrdno, CurrentKarte);
             sm_kensa.FormClosing += frm_kensa_addedit_FormClosing;
             sm_kensa.ShowDialog(this);
             if (sm_kensa.is_registered)
             {
-                F(CurrentKarte.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
         }
 
-        private void I(string haqrdno)
+        private void AddFilaExam(string haqrdno)
         {
-            bool exists_data = v(haqrdno);
+            bool exists_data = HasFilaExamOn(haqrdno);
             if (exists_data)
             {
                 MessageBox.Show(global::g.kk.annw(), global::g.kk.annx(),
                     MessageBoxButtons.OK, MessageBoxIcon.Information);
-                F(CurrentKarte.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
-            else if (K(haqrdno))
+            else if (EnsureConsultHistory(haqrdno))
             {
                 using (var frm_filariaexamadd = new DialogFilariaExamAdd(CurrentKarte.w, haqrdno))
                 {
@@ -627,60 +627,60 @@ namespace EvviZo
                     frm_filariaexamadd.ShowDialog();
                     if (frm_filariaexamadd.m_is_regist)
                     {
-                        F(CurrentKarte.w, haqrdno);
+                        ShowConsultDay(CurrentKarte.w, haqrdno);
                     }
                 }
             }
         }
 
-        private void Y(string haqrdno)
+        private void AddNekoExam(string haqrdno)
         {
-            bool exists_data = G(haqrdno);
+            bool exists_data = HasNekoExamOn(haqrdno);
             if (exists_data)
             {
                 MessageBox.Show(global::g.kk.annu(), global::g.kk.annv(),
                     MessageBoxButtons.OK, MessageBoxIcon.Information);
-                F(CurrentKarte.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
-            else if (K(haqrdno))
+            else if (EnsureConsultHistory(haqrdno))
             {
                 var sm_kensa = new DialogNekoExamAdd(CurrentKarte.w, haqrdno);
                 sm_kensa.FormClosing += NekoExamAdd_FormClosing;
                 sm_kensa.ShowDialog(this);
                 if (sm_kensa.is_registered)
                 {
-                    F(CurrentKarte.w, haqrdno);
+                    ShowConsultDay(CurrentKarte.w, haqrdno);
                 }
             }
         }
 
-        private void n(string haqrdno)
+        private void AddNyoExam(string haqrdno)
         {
-            if (!K(haqrdno))
+            if (!EnsureConsultHistory(haqrdno))
                 return;
             var close_form = new DialogNyoExamAddEdit(haqrdno, NyoExamItems);
             close_form.FormClosing += __n2c624232cdd221771294dfbb;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
-                F(CurrentKarte.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
         }
 
-        private void k(string haqrdno)
+        private void AddBenExam(string haqrdno)
         {
-            if (!K(haqrdno))
+            if (!EnsureConsultHistory(haqrdno))
                 return;
             var close_form = new DialogBenExamAddEdit(haqrdno);
             close_form.FormClosing += G;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
-                F(CurrentKarte.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
         }
 
-        private void nak(SqlCommand sql_cmd)
+        private void LoadBloodExamTable(SqlCommand sql_cmd)
         {
             try
             {
@@ -708,7 +708,7 @@ namespace EvviZo
         /// フィラリア検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void x(SqlCommand sql_cmd)
+        private void LoadFilaExamTable(SqlCommand sql_cmd)
         {
             try
             {
@@ -736,7 +736,7 @@ namespace EvviZo
         /// 猫白血病検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void c(SqlCommand sql_cmd)
+        private void LoadNekoExamTable(SqlCommand sql_cmd)
         {
             try
             {
@@ -764,7 +764,7 @@ namespace EvviZo
         /// 尿検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void gq(SqlCommand sql_cmd)
+        private void LoadNyoExamTable(SqlCommand sql_cmd)
         {
             try
             {
@@ -792,7 +792,7 @@ namespace EvviZo
         /// 糞便検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void F(SqlCommand sql_cmd)
+        private void LoadBenExamTable(SqlCommand sql_cmd)
         {
             try
             {
@@ -816,7 +816,7 @@ namespace EvviZo
             }
         }
 
-        private void nak(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void LoadEtcExamTable(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)

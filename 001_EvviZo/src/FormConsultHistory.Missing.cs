@@ -32,13 +32,13 @@ namespace EvviZo
 		}
 
 		// l
-		private bool __n2c624232cdd221771294dfbb(string p0)
+		private bool HasKyokenOn(string p0)
 		{
-			return a((string)global::g.kk.anpq(), p0);
+			return HasConsultItemOn((string)global::g.kk.anpq(), p0);
 		}
 
 		// OnGraphRequested
-		private void __n2c624232cdd221771294dfbb(bool p0)
+		private void ShowGraphPanel(bool p0)
 		{
 			graphPanel.Visible = p0;
 		}
@@ -49,12 +49,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
 		}
 
-		// HandleBloodExamLink's delete is DispatchBloodExamLink's (FormConsultHistory2)
-		private void __n7902699be42c8a8e46fbbb45(int p0, string p1)
-		{
-			DeleteBloodExam(p0);
-		}
-
 		// a
 		private void __nef2d127de37b942baad06145(string p0)
 		{
@@ -63,7 +57,7 @@ namespace EvviZo
 
 		// FilariaAddEdit_FormClosing: a heartworm record entered is saved on its consult day with the insert
 		// BuildFilariaSql makes; no piece writes an edit's changes, so an edit saves nothing (-1)
-		private int a(EvviZo.DialogFilariaAddEdit p0)
+		private int SaveFilariaEntry(EvviZo.DialogFilariaAddEdit p0)
 		{
 			if (!p0.m_is_registered)
 			{
@@ -72,10 +66,10 @@ namespace EvviZo
 			return AddConsultItem(p0.m_consult_date, (string)global::g.kk.anpv(), historyId => BuildFilariaSql(p0, historyId));
 		}
 
-		// NomiAddEdit_FormClosing, which bound to a(object) without it: a flea record
+		// NomiAddEdit_FormClosing, which bound to DispThumbnails(object) without it: a flea record
 		// entered is saved on its consult day with the insert BuildNomiSql makes; no piece writes
 		// an edit's changes
-		private void a(EvviZo.DialogNomiAddEdit p0)
+		private void SaveNomiEntry(EvviZo.DialogNomiAddEdit p0)
 		{
 			if (p0.is_registered)
 			{
@@ -84,31 +78,31 @@ namespace EvviZo
 		}
 
 		// KyokenAddEdit_FormClosing: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
-		private int a(EvviZo.DialogKyokenAddEdit p0)
+		private int SaveKyokenEntry(EvviZo.DialogKyokenAddEdit p0)
 		{
 			if (!p0.exb)
 			{
 				return -1;
 			}
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.SaveKyokenEntry");
 		}
 
-		// FilariaExamAdd_FormClosing: the filaria exam entered is saved on its day with the insert a(DialogFilariaExamAdd, int) builds
-		private int a(EvviZo.DialogFilariaExamAdd p0)
+		// FilariaExamAdd_FormClosing: the filaria exam entered is saved on its day with the insert BuildFilaExamSql builds
+		private int SaveFilaExamEntry(EvviZo.DialogFilariaExamAdd p0)
 		{
-			return AddConsultItem(p0.m_fila_exam_date, (string)global::g.kk.anqn(), historyId => a(p0, historyId) + (string)global::g.kk.yyi());
+			return AddConsultItem(p0.m_fila_exam_date, (string)global::g.kk.anqn(), historyId => BuildFilaExamSql(p0, historyId) + (string)global::g.kk.yyi());
 		}
 
-		// NekoExamAdd_FormClosing: the cat exam entered is saved on its day with the insert a(DialogNekoExamAdd, int) builds
-		private int a(EvviZo.DialogNekoExamAdd p0)
+		// NekoExamAdd_FormClosing: the cat exam entered is saved on its day with the insert BuildNekoExamSql builds
+		private int SaveNekoExamEntry(EvviZo.DialogNekoExamAdd p0)
 		{
-			return AddConsultItem(p0.neko_exam_date, (string)global::g.kk.anqj(), historyId => a(p0, historyId));
+			return AddConsultItem(p0.neko_exam_date, (string)global::g.kk.anqj(), historyId => BuildNekoExamSql(p0, historyId));
 		}
 
 		// NyoExamAddEdit_FormClosing
-		private int a(EvviZo.DialogNyoExamAddEdit p0)
+		private int SaveNyoExamEntry(EvviZo.DialogNyoExamAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.SaveNyoExamEntry");
 		}
 
 		// a
@@ -118,24 +112,17 @@ namespace EvviZo
 		}
 
 		// a
-		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
+		private C1.C1Report.C1Report MakeBloodCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.MakeBloodCertificate");
 		}
 
 		// a, wq, nak: the urine or stool certificate
 		// is printed with the printer, paper, orientation and colour its print setting chose, centred
 		// by the setting's margins (two copies when the duplicate is checked)
-		private void a(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
+		private void PrintCertificate(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
 		{
 			PrintCertificate(p1, p0.lbl_prt_name.Text, p0.name_papersize, p0.m_pp_kbn, p0.string_idx, p0.string_source, document => p0.GetReportMargins(document, p1), p0.cbx_print_dupe.Checked);
-		}
-
-		// wq: the urine exam's part of its certificate, which CreateHistoryReport
-		// (FormConsultHistory_a.cs) makes from the exam's row
-		private C1.C1Report.C1Report a(string p0, System.Data.DataRow p1)
-		{
-			return CreateHistoryReport(p0, p1);
 		}
 
 		// HandleFilaExamLink, HandleNekoExamLink, HandleNyoExamLink, HandleBenExamLink
@@ -174,16 +161,16 @@ namespace EvviZo
 		}
 
 		// Accessors.OnKensaDialogClosing: the blood exam's edit saved; no piece writes an edit's changes (without this
-		// member the call bound to a(object), the list reader a(object))
-		private void a(EvviZo.DialogKensaAddEdit p0)
+		// member the call bound to DispThumbnails(object))
+		private void SaveBloodExamEdit(EvviZo.DialogKensaAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.SaveBloodExamEdit");
 		}
 
 		// nak
-		private int a(int p0, string p1)
+		private int GetNextImageId(int p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.GetNextImageId");
 		}
 
 		// ProcessBloodExamHistory
@@ -200,7 +187,7 @@ namespace EvviZo
 
 		// a, wq: the blood exam's report goes to the print
 		// setting's preview when it asked for one (m_isPreview), else to its printer
-		private void a(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
+		private void PrintCertificate(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
 		{
 			if (p0.m_isPreview)
 			{
@@ -212,7 +199,7 @@ namespace EvviZo
 
 		/// <summary>
 		/// Prints a certificate's report as the karte prints the certificates (see
-		/// a(FormPrintSettingCertificate, ...)): on the printer, paper, tray, orientation and colour
+		/// PrintCertificate(FormPrintSettingCertificate, ...)): on the printer, paper, tray, orientation and colour
 		/// chosen, with the margins the print setting gives for the page; a failure is told in a message.
 		/// </summary>
 		private void PrintCertificate(C1.C1Report.C1Report report, string printer, string paper, string source, string landscape, string color, Func<System.Drawing.Printing.PrintDocument, System.Drawing.Printing.Margins> margins, bool duplicate)
@@ -254,17 +241,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// SaveSpec: the consult's fee items go onto the spec (its id, its number, the fee or
-		// set chosen) within SaveSpec's transaction, as SaveConsultHistory writes them
-		private void a(System.Data.SqlClient.SqlCommand p0, int p1, int p2, int p3)
-		{
-			SaveConsultHistory(p0, p1, p2, p3);
-		}
-
 		// a
-		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
+		private C1.C1Report.C1Report MakeBloodCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.MakeBloodCertificate");
 		}
 
 		// BindEntireImage
@@ -303,19 +283,19 @@ namespace EvviZo
 		{
 			if (p0 == "fila_exam")
 			{
-				return v(p1);
+				return HasFilaExamOn(p1);
 			}
 			if (p0 == "neko_exam")
 			{
-				return G(p1);
+				return HasNekoExamOn(p1);
 			}
 			if (p0 == "nyo_exam")
 			{
-				return a((string)global::g.kk.anqg(), p1);
+				return HasConsultItemOn((string)global::g.kk.anqg(), p1);
 			}
 			if (p0 == "ben_exam")
 			{
-				return a((string)global::g.kk.anqd(), p1);
+				return HasConsultItemOn((string)global::g.kk.anqd(), p1);
 			}
 			return false;
 		}
@@ -383,7 +363,7 @@ namespace EvviZo
 		// FormClosed_add_NewNomi, FormClosed_Chushi_AdviceSave
 		private bool CheckSelectedDate(string p0)
 		{
-			return K(p0);
+			return EnsureConsultHistory(p0);
 		}
 
 		// UpdateVitalCommand
@@ -511,16 +491,16 @@ namespace EvviZo
 		}
 
 		// exportConsultCertificate, exportMemo_VaccineV2, exportConsultCertificateFilaria, exportMemoFilaria, exportConsultCertificateNomi, exportMemoNomi, exportConsultCertificateKyoken, exportMemoKyoken, exportMemoMainLogic: where the exams' links draw the karte
-		// again (wsh), the prevention records' do
+		// again (RefreshConsultDay), the prevention records' do
 		private void focusSearchText()
 		{
-			wsh();
+			RefreshConsultDay();
 		}
 
 		// Y, NekoExamAdd_FormClosing
-		private bool G(string p0)
+		private bool HasNekoExamOn(string p0)
 		{
-			return a((string)global::g.kk.anqj(), p0);
+			return HasConsultItemOn((string)global::g.kk.anqj(), p0);
 		}
 
 		// FormClosed_Chushi_AdviceSave
@@ -571,9 +551,9 @@ namespace EvviZo
 		}
 
 		// wq
-		private C1.C1Report.C1Report gq(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
+		private C1.C1Report.C1Report MakeBloodHistoryCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.gq");
+			throw new NotSupportedException("FormConsultHistory.MakeBloodHistoryCertificate");
 		}
 
 		// OnClickMenuItem
@@ -621,11 +601,11 @@ namespace EvviZo
 		// FormClosed_add_NewNomi
 		private bool isExistNomi(string p0)
 		{
-			return wuw(p0);
+			return HasNomiOn(p0);
 		}
 
 		// Z, I, Y, n
-		private bool K(string p0)
+		private bool EnsureConsultHistory(string p0)
 		{
 			try
 			{
@@ -709,12 +689,6 @@ namespace EvviZo
 		}
 
 		// nak
-		private C1.C1Report.C1Report nak(string p0, EvviZo.DialogPrintSettingCertiNyoBen p1)
-		{
-			return MakeExamDataReport(p0, p1);
-		}
-
-		// nak
 		private string nak(System.Collections.Generic.List<int> p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
@@ -768,10 +742,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.printMainLogic");
 		}
 
-		// exportMemoMainLogic: a record changed meanwhile: the karte is drawn again (wsh)
+		// exportMemoMainLogic: a record changed meanwhile: the karte is drawn again (RefreshConsultDay)
 		private void refreshList()
 		{
-			wsh();
+			RefreshConsultDay();
 		}
 
 		// createVaccinePrintHtml, createFilariaPrintHtml, createNomiPrintHtml, createKyotuPrintHtml
@@ -790,7 +764,7 @@ namespace EvviZo
 		private object RetrieveExaminationEvent()
 		{
 			// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
-			return wqv();
+			return GetShownConsultDate();
 		}
 
 		// ImagePaneMenu_ItemClicked
@@ -844,7 +818,7 @@ namespace EvviZo
 		}
 
 		// frm_item_va_FormClosed, frm_selectday_va_FormClosed, DropDownVaccine_FormClosed
-		private void U(string p0)
+		private void OpenVaccineAdd(string p0)
 		{
 			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(CurrentKarte, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
 			dialog.ShowDialog(this);
@@ -888,9 +862,9 @@ namespace EvviZo
 		}
 
 		// I, FilariaExamAdd_FormClosing
-		private bool v(string p0)
+		private bool HasFilaExamOn(string p0)
 		{
-			return a((string)global::g.kk.anqn(), p0);
+			return HasConsultItemOn((string)global::g.kk.anqn(), p0);
 		}
 
 		// PicBox_DoubleClick
@@ -928,7 +902,7 @@ namespace EvviZo
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
-				x(connection.CreateCommand());
+				LoadFilaExamTable(connection.CreateCommand());
 			}
 			System.Data.DataRow[] rows = FilaExamTable.Select((string)global::g.kk.anqv() + " = " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
@@ -959,7 +933,7 @@ namespace EvviZo
 				DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(rows[0]);
 				if (dialog.ShowDialog(this) == DialogResult.OK)
 				{
-					F(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
+					ShowConsultDay(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
 				}
 			}
 		}
@@ -969,7 +943,7 @@ namespace EvviZo
 		private void willShowKyotuData()
 		{
 			KyokenTable.Clear();
-			ReadKarteTable(W);
+			ReadKarteTable(LoadKyokenTable);
 		}
 
 		// exportConsultCertificateNomi: the pet's flea records are read again
@@ -989,7 +963,7 @@ namespace EvviZo
 			if (!CheckRequestState(ConsultTypeEnum.MedicalMemo, p0, ref message))
 			{
 				MessageBox.Show(message, (string)global::g.kk.aoex(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			EditConsultComment(p0);
@@ -1038,9 +1012,9 @@ namespace EvviZo
 		}
 
 		// EditVitalSign
-		private string wq(EvviZo.DataSet_Vital p0)
+		private string BuildVitalUpdateSql(EvviZo.DataSet_Vital p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wq");
+			throw new NotSupportedException("FormConsultHistory.BuildVitalUpdateSql");
 		}
 
 		// a
@@ -1068,9 +1042,9 @@ namespace EvviZo
 		}
 
 		// EditFilaExam: the pet's filaria exams are read again (x)
-		private void wqd()
+		private void ReloadFilaExamTable()
 		{
-			ReadKarteTable(x);
+			ReadKarteTable(LoadFilaExamTable);
 		}
 
 		// RunCommand
@@ -1080,28 +1054,28 @@ namespace EvviZo
 		}
 
 		// OpenNekoExamCertificateSetting, EditNekoExam: the pet's cat exams are read again (c)
-		private void wqi()
+		private void ReloadNekoExamTable()
 		{
-			ReadKarteTable(c);
+			ReadKarteTable(LoadNekoExamTable);
 		}
 
 		// DialogConsultComment_FormClosing, FilariaExamAdd_FormClosing, NekoExamAdd_FormClosing
-		private void wqk()
+		private void RefreshConsultDay()
 		{
 			// The day shown is read again, as the exam entries do after a save (F).
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
 		// EditNyoExam: the pet's urine exams are read again (gq)
-		private void wqo()
+		private void ReloadNyoExamTable()
 		{
-			ReadKarteTable(gq);
+			ReadKarteTable(LoadNyoExamTable);
 		}
 
 		// EditBenExam: the pet's stool exams are read again (F)
-		private void wqq()
+		private void ReloadBenExamTable()
 		{
-			ReadKarteTable(F);
+			ReadKarteTable(LoadBenExamTable);
 		}
 
 		// Reads one of the karte's tables (the pet's records of a kind) with its reader on a connection
@@ -1116,7 +1090,7 @@ namespace EvviZo
 		}
 
 		// yH, EditConsultComment, OpenNomiEdit, KensaEdit_Click
-		private string wqv()
+		private string GetShownConsultDate()
 		{
 			return ekarteConsultDateLabel.Text;
 		}
@@ -1145,41 +1119,20 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wse");
 		}
 
-		// VitalEdit_Click, EditFilaExam and its siblings, EditVitalSign and its siblings: the karte is drawn again with the day
-		// shown read again (wqk)
-		private void wsh()
-		{
-			wqk();
-		}
-
-		// ShowVaccineCertificate: the pet's vaccines are read again (LoadVaccineHistory), as the certificate's
-		// setting reads them (vaccineCertificateSettingToolStripMenuItem1)
-		private void wsm()
-		{
-			LoadVaccineHistory();
-		}
-
 		// RunCommand
 		private void wso()
 		{
 			throw new NotSupportedException("FormConsultHistory.wso");
 		}
 
-		// p, wth
-		private void wtf()
+		// ShowAttachmentsOfKind, ShowAllAttachments
+		private void ClearImagePageLabels()
 		{
 			// The attachment list starts again from no page.
 			ekarteImgDataPageCurLabel.Text = "";
 			ekarteImgDataPageCountLabel.Text = "";
 			imageDataPageCurLabel.Text = "";
 			imageDataPageCountLabel.Text = "";
-		}
-
-		// p, wth
-		private void wtj()
-		{
-			// A list still being read is stopped first.
-			StopLoadThread();
 		}
 
 		// yn,
@@ -1212,10 +1165,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wuh");
 		}
 
-		// Accessors.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert a(DialogKensaAddEdit, int) builds
-		private int wum(EvviZo.DialogKensaAddEdit p0)
+		// Accessors.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert BuildBloodExamSql builds
+		private int SaveBloodExamEntry(EvviZo.DialogKensaAddEdit p0)
 		{
-			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => a(p0, historyId));
+			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => BuildBloodExamSql(p0, historyId));
 		}
 
 		// p
@@ -1230,16 +1183,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wuu");
 		}
 
-		// __n4b227777d4dd1fc61c6f884f, frm_item_fila_FormClosed, frm_selectday_fi_FormClosed
-		private bool wuv(string p0)
+		// AddFilaria, frm_item_fila_FormClosed, frm_selectday_fi_FormClosed
+		private bool HasFilariaOn(string p0)
 		{
-			return a((string)global::g.kk.anpv(), p0);
+			return HasConsultItemOn((string)global::g.kk.anpv(), p0);
 		}
 
 		// i
-		private bool wuw(string p0)
+		private bool HasNomiOn(string p0)
 		{
-			return a((string)global::g.kk.anpt(), p0);
+			return HasConsultItemOn((string)global::g.kk.anpt(), p0);
 		}
 
 		// w3
@@ -1260,39 +1213,14 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wvn");
 		}
 
-		// BuildSteroidHtml, nak: the vaccines' ids in the order getVvpCode reads them
-		private System.Collections.Generic.List<int> wvw(System.Collections.Generic.List<int> p0)
-		{
-			return getVvpCode(p0);
-		}
-
 		// w3
 		private void wvx(object p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvx");
 		}
 
-		// BuildSteroidHtml, nak: the heartworm records' ids in the order getPhpCode reads them
-		private System.Collections.Generic.List<int> wvy(System.Collections.Generic.List<int> p0)
-		{
-			return getPhpCode(p0);
-		}
-
-		// Accessors.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (OpenBloodExamCertificateSetting), as
-		// the other exams' entries open theirs after saving (OpenFilaExamCertificateSetting, OpenNekoExamCertificateSetting, OpenNyoExamCertificateSetting)
-		private void wwe(int p0, int p1)
-		{
-			OpenBloodExamCertificateSetting(p0);
-		}
-
-		// BuildSteroidHtml, nak: the flea records' ids in the order getPinCode reads them
-		private System.Collections.Generic.List<int> x(System.Collections.Generic.List<int> p0)
-		{
-			return getPinCode(p0);
-		}
-
 		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
-		private int x(string p0)
+		private int GetHistoryId(string p0)
 		{
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{

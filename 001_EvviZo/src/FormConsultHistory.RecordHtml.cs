@@ -35,10 +35,10 @@ namespace EvviZo
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			text = wvf(text);
-			// The list is reordered by wut before rendering, so the output order follows wut and
+			text = CleanTemplate(text);
+			// The list is reordered by OrderBloodExamIds before rendering, so the output order follows OrderBloodExamIds and
 			// not the caller's list.
-			list = wut(list);
+			list = OrderBloodExamIds(list);
 			int num = 0;
 			int num2 = list.Count - 1;
 			int num3 = num;
@@ -86,11 +86,11 @@ namespace EvviZo
 				sTemplate = sTemplate.Replace("<TREATMENT>", text);
 				if (bArrange)
 				{
-					this.a(ref sTemplate);
+					this.RemoveHeadingBlocks(ref sTemplate);
 				}
 				else
 				{
-					this.wq(ref sTemplate, this.BloodExamKind, nSeq);
+					this.TagHeadingLinks(ref sTemplate, this.BloodExamKind, nSeq);
 				}
 				result = sTemplate;
 			}
@@ -130,11 +130,11 @@ namespace EvviZo
 					DataRow dataRow = dataTable.Rows[0];
 					if (Conversions.ToBoolean(dataRow["PART_NOW"]))
 					{
-						empty = this.c(nHospNo, dataRow);
+						empty = this.BuildFilaExamValuesHtml(nHospNo, dataRow);
 					}
 					else
 					{
-						empty = this.x(nHospNo, dataRow);
+						empty = this.BuildFilaExamItemsHtml(nHospNo, dataRow);
 					}
 				}
 				finally
@@ -146,7 +146,7 @@ namespace EvviZo
 				}
 				if (bArrange)
 				{
-					this.a(ref empty);
+					this.RemoveHeadingBlocks(ref empty);
 				}
 				result = empty;
 			}
@@ -178,7 +178,7 @@ namespace EvviZo
 					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				DataRow dataRow = array[0];
 				string text2 = "";
 				string text2_ = "";
@@ -222,11 +222,11 @@ namespace EvviZo
 				text = text.Replace("<AFTER_TREAT_DAY_CNT>", text2_2);
 				if (bArrange)
 				{
-					this.a(ref text);
+					this.RemoveHeadingBlocks(ref text);
 				}
 				else
 				{
-					this.wq(ref text, this.NekoExamKind, nHospNo);
+					this.TagHeadingLinks(ref text, this.NekoExamKind, nHospNo);
 				}
 				result = text;
 			}
@@ -246,7 +246,7 @@ namespace EvviZo
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			text = wvf(text);
+			text = CleanTemplate(text);
 			int num = 0;
 			int num2 = list.Count - 1;
 			int num3 = num;
@@ -279,7 +279,7 @@ namespace EvviZo
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			text = wvf(text);
+			text = CleanTemplate(text);
 			int num = 0;
 			int num2 = list.Count - 1;
 			int num3 = num;
@@ -318,50 +318,50 @@ namespace EvviZo
 					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				DataRow dataRow = dataTable.Rows[0];
 				// Each symptom whose flag is false is passed to a together with its label. A
 				// DBNull flag makes ToBoolean throw.
 				if (!Conversions.ToBoolean(dataRow["FEVER"]))
 				{
-					this.a(ref text, "発熱、");
+					this.RemoveBlock(ref text, "発熱、");
 				}
 				if (!Conversions.ToBoolean(dataRow["EMESIS"]))
 				{
-					this.a(ref text, "嘔吐、");
+					this.RemoveBlock(ref text, "嘔吐、");
 				}
 				if (!Conversions.ToBoolean(dataRow["COUGH"]))
 				{
-					this.a(ref text, "咳、");
+					this.RemoveBlock(ref text, "咳、");
 				}
 				if (!Conversions.ToBoolean(dataRow["DISCHARGE"]))
 				{
-					this.a(ref text, "鼻水、");
+					this.RemoveBlock(ref text, "鼻水、");
 				}
 				if (!Conversions.ToBoolean(dataRow["WEIGTH_CHANGE"]))
 				{
-					this.a(ref text, "体重変動、");
+					this.RemoveBlock(ref text, "体重変動、");
 				}
 				if (!Conversions.ToBoolean(dataRow["FEED"]))
 				{
-					this.a(ref text, "食欲、");
+					this.RemoveBlock(ref text, "食欲、");
 				}
 				if (!Conversions.ToBoolean(dataRow["DRINK"]))
 				{
-					this.a(ref text, "飲水量、");
+					this.RemoveBlock(ref text, "飲水量、");
 				}
 				if (!Conversions.ToBoolean(dataRow["URINE"]))
 				{
-					this.a(ref text, "尿量、");
+					this.RemoveBlock(ref text, "尿量、");
 				}
 				if (bArrange)
 				{
-					this.a(ref text);
+					this.RemoveHeadingBlocks(ref text);
 				}
 				else
 				{
 					int hospNo = Conversions.ToInteger(dataTable.Rows[0]["HOSP_NO"]);
-					this.wq(ref text, this.mzd, hospNo);
+					this.TagHeadingLinks(ref text, this.mzd, hospNo);
 				}
 				result = text;
 			}
@@ -441,11 +441,11 @@ namespace EvviZo
 			sEtc = sEtc.Replace("<COMMENT>", value2);
 			if (bArrange)
 			{
-				this.a(ref sEtc);
+				this.RemoveHeadingBlocks(ref sEtc);
 			}
 			else
 			{
-				this.wq(ref sEtc, template, nHospNo);
+				this.TagHeadingLinks(ref sEtc, template, nHospNo);
 			}
 			result = sEtc;
 			return result;
@@ -485,7 +485,7 @@ namespace EvviZo
 				}
 				if (list.Count > 1)
 				{
-					list = wvw(list);
+					list = getVvpCode(list);
 				}
 				int num7 = 0;
 				int num8 = listItemTagComplete.Count - 1;
@@ -506,7 +506,7 @@ namespace EvviZo
 				}
 				if (list2.Count > 1)
 				{
-					list2 = wvy(list2);
+					list2 = getPhpCode(list2);
 				}
 				int num12 = 0;
 				int num13 = listItemTagComplete.Count - 1;
@@ -527,7 +527,7 @@ namespace EvviZo
 				}
 				if (list3.Count > 1)
 				{
-					list3 = this.x(list3);
+					list3 = this.getPinCode(list3);
 				}
 				int num17 = 0;
 				int num18 = listItemTagComplete.Count - 1;
@@ -567,7 +567,7 @@ namespace EvviZo
 						ProjectData.SetProjectError(ex);
 						ProjectData.ClearProjectError();
 					}
-					text = wvf(text);
+					text = CleanTemplate(text);
 					string oldValue = text;
 					string newValue = (string)kk.ansp() + this.mzj + (string)kk.aazi() + Conversions.ToString(nHospNo) + (string)kk.anuu();
 					text = oldValue.Replace("<IMG_SRC_CARTE_BODY_CATEGORY_NAIKA_01>", newValue);
@@ -583,7 +583,7 @@ namespace EvviZo
 						Exception ex3 = ex2;
 						ProjectData.ClearProjectError();
 					}
-					text2 = wvf(text2);
+					text2 = CleanTemplate(text2);
 					// Sections are appended in a fixed order: allergy vaccine, steroid medicine,
 					// ointment, then immunotherapy. They all share one STEROID_HISTORY_LIST
 					// template.
@@ -751,11 +751,11 @@ namespace EvviZo
 					stringSteroidHistory = stringSteroidHistory.Replace((string)kk.anuj(), text2);
 					if (bArrange)
 					{
-						this.a(ref stringSteroidHistory);
+						this.RemoveHeadingBlocks(ref stringSteroidHistory);
 					}
 					else
 					{
-						this.wq(ref stringSteroidHistory, this.VacKind, nHospNo);
+						this.TagHeadingLinks(ref stringSteroidHistory, this.VacKind, nHospNo);
 					}
 					result = stringSteroidHistory;
 				}
@@ -821,7 +821,7 @@ namespace EvviZo
 				stringSteriod = stringSteriod.Replace((string)kk.anuj(), text2);
 				if (bArrange)
 				{
-					this.a(ref stringSteriod);
+					this.RemoveHeadingBlocks(ref stringSteriod);
 				}
 				else
 				{
@@ -832,7 +832,7 @@ namespace EvviZo
 					{
 						stringSteriod = stringSteriod.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
 					}
-					this.wq(ref stringSteriod, this.FilaKind, nHospNo);
+					this.TagHeadingLinks(ref stringSteriod, this.FilaKind, nHospNo);
 				}
 				result = stringSteriod;
 			}
@@ -899,14 +899,14 @@ namespace EvviZo
 				stringSteroidHistory = stringSteroidHistory.Replace((string)kk.anuj(), text2);
 				if (bArrange)
 				{
-					this.a(ref stringSteroidHistory);
+					this.RemoveHeadingBlocks(ref stringSteroidHistory);
 				}
 				else
 				{
 					// Ointments always have the marker removed in this mode, whatever their
 					// side-effect notes say.
 					stringSteroidHistory = stringSteroidHistory.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
-					this.wq(ref stringSteroidHistory, this.NomiKind, nHospNo);
+					this.TagHeadingLinks(ref stringSteroidHistory, this.NomiKind, nHospNo);
 				}
 				result = stringSteroidHistory;
 			}
@@ -933,7 +933,7 @@ namespace EvviZo
 					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				DataRow dataRow = array[0];
 				string text2 = "";
 				string text3 = "";
@@ -986,11 +986,11 @@ namespace EvviZo
 				text = text.Replace("<HTML_IF_IMMUNOTHERAPY_INFO_ORAL>", text4);
 				if (bArrange)
 				{
-					this.a(ref text);
+					this.RemoveHeadingBlocks(ref text);
 				}
 				else
 				{
-					this.wq(ref text, this.KyokenKind, nHospNo);
+					this.TagHeadingLinks(ref text, this.KyokenKind, nHospNo);
 				}
 				result = text;
 			}
@@ -1025,13 +1025,13 @@ namespace EvviZo
 						((IDisposable)sqlDataAdapter).Dispose();
 					}
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				string oldValue = text;
 				string newValue = (string)kk.ansp() + this.mze + (string)kk.aazi() + Conversions.ToString(nHospNo) + (string)kk.antx();
 				text = oldValue.Replace("<IMG_SRC_CARTE_BODY_CATEGORY_ALLERGY_DERMATO_01>", newValue);
 				// w is applied before the note placeholders are filled, so the notes text itself
 				// never passes through w.
-				this.wq(ref text, this.myy, nHospNo);
+				this.TagHeadingLinks(ref text, this.myy, nHospNo);
 				string value = "";
 				// A null COMMENT_ORAL_ALLE or COMMENT_SPEC_ALLE gives an empty string. The
 				// specific-allergy comment stays empty when SoapTable has no row.

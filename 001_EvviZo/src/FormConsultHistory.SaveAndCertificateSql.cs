@@ -229,7 +229,7 @@ namespace EvviZo
 					Obj.Visible = false;
 					selectedIdList.Clear();
 					selectedIdList.Add(num);
-					wsm();
+					LoadVaccineHistory();
 					DataRow[] array = VaccineTable.Select(ResourceStrings.anna() + Conversions.ToString(num));
 					if (array.Length > 0)
 					{

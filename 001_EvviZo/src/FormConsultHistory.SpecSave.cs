@@ -164,7 +164,7 @@ namespace EvviZo
                             sqlCommand.CommandText = BuildSpecInsertSql(staffName) + g.yyi();
                             specId = Conversions.ToInteger(sqlCommand.ExecuteScalar());
                         }
-                        this.a(sqlCommand, specId, specNumber, mode);
+                        this.SaveConsultHistory(sqlCommand, specId, specNumber, mode);
                         sqlCommand.Transaction.Commit();
                     }
                     finally

@@ -11,7 +11,7 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : Form
 	{
-		private void x(System.Data.DataRow row, EvviZo.FormConsultHistory.ThumbnailFrame view)
+		private void ShowImageThumbnail(System.Data.DataRow row, EvviZo.FormConsultHistory.ThumbnailFrame view)
 		{
 			try
 			{
@@ -64,7 +64,7 @@ namespace EvviZo
 				}
 				if (needsRefresh)
 				{
-					System.Drawing.Bitmap thumbnail = this.wun(row);
+					System.Drawing.Bitmap thumbnail = this.MakeImageThumbnail(row);
 					try
 					{
 						if (thumbnail != null)
@@ -154,7 +154,7 @@ namespace EvviZo
 			}
 		}
 
-		private System.Drawing.Bitmap wwk(System.Data.DataRow row)
+		private System.Drawing.Bitmap MakePhotoThumbnail(System.Data.DataRow row)
 		{
 			System.Drawing.Bitmap result = null;
 			try
@@ -251,7 +251,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private System.Drawing.Bitmap wwn(System.Data.DataRow row)
+		private System.Drawing.Bitmap MakeMovieThumbnail(System.Data.DataRow row)
 		{
 			System.Drawing.Bitmap result = null;
 			try
@@ -317,12 +317,12 @@ namespace EvviZo
 			return result;
 		}
 
-		private System.Drawing.Bitmap wun(System.Data.DataRow row)
+		private System.Drawing.Bitmap MakeImageThumbnail(System.Data.DataRow row)
 		{
 			System.Drawing.Bitmap result = null;
 			try
 			{
-				byte[] imageBytes = this.a(row, this.ThumbnailWidth, this.ThumbnailHeight);
+				byte[] imageBytes = this.MakeThumbnail(row, this.ThumbnailWidth, this.ThumbnailHeight);
 				System.Drawing.Image image = (System.Drawing.Image)new System.Drawing.ImageConverter().ConvertFrom(imageBytes);
 				try
 				{
@@ -345,7 +345,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private void nbt(object sender, System.EventArgs e)
+		private void OpenLinkedViewer(object sender, System.EventArgs e)
 		{
 			this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
 			global::w.EtcFunction.StartLinkedApp(this.CurrentKarte.w);
@@ -486,7 +486,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private void wtw()
+		private void CreateThumbnailTooltip()
 		{
 			this.ThumbnailTooltip = new C1SuperTooltip();
 			this.ThumbnailTooltip.AutomaticDelay = 100;
@@ -494,7 +494,7 @@ namespace EvviZo
 			this.ThumbnailTooltip.Font = new System.Drawing.Font((string)global::g.kk.xmq(), 8f, System.Drawing.FontStyle.Regular);
 		}
 
-		private void nby(object sender, System.EventArgs e)
+		private void ShowTagTooltip(object sender, System.EventArgs e)
 		{
 			System.Windows.Forms.Control control = (System.Windows.Forms.Control)sender;
 			string tagText;
@@ -531,7 +531,7 @@ namespace EvviZo
 			}
 		}
 
-		private void nbz(object sender, System.EventArgs e)
+		private void HideTagTooltip(object sender, System.EventArgs e)
 		{
 			this.ThumbnailTooltip.Hide();
 		}

@@ -310,7 +310,7 @@ namespace EvviZo
 						value = global::w.EtcFunction.GetShootDate(path);
 						DateTime creationTime = System.IO.File.GetCreationTime(path);
 						value2 = creationTime.ToString("yyyyMMdd");
-						Bitmap bitmap = this.wwk(dr);
+						Bitmap bitmap = this.MakePhotoThumbnail(dr);
 						try
 						{
 							if (bitmap != null)
@@ -461,7 +461,7 @@ namespace EvviZo
 						}
 						if (flag)
 						{
-							using (Bitmap bitmap = this.wwn(dr))
+							using (Bitmap bitmap = this.MakeMovieThumbnail(dr))
 							{
 								if (bitmap != null)
 								{

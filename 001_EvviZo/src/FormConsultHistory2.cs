@@ -43,7 +43,7 @@ namespace EvviZo {
             }
         }
         
-        private global::System.String x(global::System.Data.DataRow row) {
+        private global::System.String BuildSoapHtml(global::System.Data.DataRow row) {
             global::System.String format = "";
             global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aofi() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
@@ -56,7 +56,7 @@ namespace EvviZo {
             finally {
                 if (adapter != null) ((global::System.IDisposable)(adapter)).Dispose();
             }
-            format = this.wvf(format);
+            format = this.CleanTemplate(format);
             global::System.Int32 historyId = Conversions.ToInteger(row[(string)global::g.kk.ahax()]);
             // Tags are inserted before the placeholders are replaced, so the headings are found in
             // the bare template and not in user text put in later.
@@ -79,11 +79,11 @@ namespace EvviZo {
             format = format.Replace((string)global::g.kk.antl(), attending);
             // The vitals block is replaced last. Headings or placeholder text inside the vitals
             // values are not processed again by the replacements above.
-            format = format.Replace((string)global::g.kk.ansl(), this.c(row));
+            format = format.Replace((string)global::g.kk.ansl(), this.BuildVitalHtml(row));
             return format;
         }
         
-        private global::System.String c(global::System.Data.DataRow row) {
+        private global::System.String BuildVitalHtml(global::System.Data.DataRow row) {
             global::System.String format = "";
             global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoff() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
             try {
@@ -94,7 +94,7 @@ namespace EvviZo {
             finally {
                 if (adapter != null) ((global::System.IDisposable)(adapter)).Dispose();
             }
-            format = this.wvf(format);
+            format = this.CleanTemplate(format);
             // Two template tokens are removed before filling. This block is embedded inside
             // another template, so these tokens are not meant to appear here.
             format = format.Replace((string)global::g.kk.xtt(), "");
@@ -200,9 +200,9 @@ namespace EvviZo {
             global::System.Data.DataRow[] rows = this.VitalTable.Select((string)global::g.kk.amzx() + Conversions.ToString(historyId));
             if (rows.Length == 0) {
                 // If the record is gone from the local table, the user is told and the view is
-                // rebuilt by wsh before returning.
+                // rebuilt by RefreshConsultDay before returning.
                 global::System.Windows.Forms.MessageBox.Show((string)global::g.kk.aofd(), (string)global::g.kk.aofe(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Asterisk);
-                this.wsh();
+                this.RefreshConsultDay();
                 return ;
             }
             global::System.Data.DataRow row = rows[0];
@@ -253,11 +253,11 @@ namespace EvviZo {
                 try {
                     cn.Open();
                     global::System.Data.SqlClient.SqlCommand cmd = cn.CreateCommand();
-                    // The UPDATE from wq(vital) and the follow-up command in a(cmd, vital) share
+                    // The UPDATE from BuildVitalUpdateSql(vital) and the follow-up command in a(cmd, vital) share
                     // one transaction. If either one throws, Commit is skipped, and disposing the
                     // connection rolls both back.
                     cmd.Transaction = cn.BeginTransaction();
-                    cmd.CommandText = this.wq(vital);
+                    cmd.CommandText = this.BuildVitalUpdateSql(vital);
                     cmd.ExecuteNonQuery();
                     this.a(cmd, vital);
                     cmd.Transaction.Commit();
@@ -274,11 +274,11 @@ namespace EvviZo {
             }
             // The local copy is updated only after a successful commit, and then the view is
             // rebuilt.
-            this.a(vital);
-            this.wsh();
+            this.DispThumbnails(vital);
+            this.RefreshConsultDay();
         }
         
-        private global::System.String a(global::System.Collections.Generic.List<global::System.String> lines) {
+        private global::System.String BuildCommentHtml(global::System.Collections.Generic.List<global::System.String> lines) {
             if (lines.Count == 0) {
                 return "";
             }
@@ -289,13 +289,13 @@ namespace EvviZo {
             for (global::System.Int32 index = 0; index <= lines.Count - 1; index++) {
                 if (lines[index].Contains((string)global::g.kk.aofa())) {
                     global::System.Int32 examId = Conversions.ToInteger(Strings.Split(lines[index], (string)global::g.kk.zae(), -1, CompareMethod.Binary)[1]);
-                    result = this.wvh(examId);
+                    result = this.BuildCommentHtml(examId);
                 }
             }
             return result;
         }
         
-        private global::System.String wvh(global::System.Int32 examId) {
+        private global::System.String BuildCommentHtml(global::System.Int32 examId) {
             global::System.Data.DataTable comments = new global::System.Data.DataTable();
             global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_COMMENT + (string)global::g.kk.anfu() + Conversions.ToString(examId) + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1);
             try {
@@ -319,7 +319,7 @@ namespace EvviZo {
             finally {
                 if (formatAdapter != null) ((global::System.IDisposable)(formatAdapter)).Dispose();
             }
-            format = this.wvf(format);
+            format = this.CleanTemplate(format);
             this.InsertLinkTags(ref format, this.CommentKind, examId);
             global::System.Data.DataRow row = comments.Rows[0];
             global::System.String item1 = Conversions.ToString(row[(string)global::g.kk.anru()]);
@@ -379,10 +379,10 @@ namespace EvviZo {
             }
             global::System.String message = "";
             // The record is checked as a medical memo before a confirmation message is built and
-            // passed with the id to wq(first, second, id).
+            // passed with the id to exportMemoMainLogic(first, second, id).
             if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.MedicalMemo, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.aoex(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
-                this.wsh();
+                this.RefreshConsultDay();
             }
             else {
                 global::System.String first = (string)global::g.kk.anoc();
@@ -391,7 +391,7 @@ namespace EvviZo {
             }
         }
         
-        private global::System.String wq(global::System.Collections.Generic.List<global::System.String> lines) {
+        private global::System.String BuildExamsHtml(global::System.Collections.Generic.List<global::System.String> lines) {
             if (lines.Count == 0) {
                 return "";
             }
@@ -407,9 +407,9 @@ namespace EvviZo {
                 }
             }
             if (firstIds.Count > 0) {
-                // The first-kind ids are post-processed by wut before use, unlike the other id
+                // The first-kind ids are post-processed by OrderBloodExamIds before use, unlike the other id
                 // lists.
-                firstIds = this.wut(firstIds);
+                firstIds = this.OrderBloodExamIds(firstIds);
             }
             // For the second and third kinds, only the first matching line is used, and break
             // stops the scan. The first, fourth and fifth kinds collect every match.
@@ -450,30 +450,30 @@ namespace EvviZo {
             finally {
                 if (adapter != null) ((global::System.IDisposable)(adapter)).Dispose();
             }
-            format = this.wvf(format);
+            format = this.CleanTemplate(format);
             global::System.Text.StringBuilder content = new global::System.Text.StringBuilder();
             // The sections are appended in a fixed order whatever the order of the lines. Changing
             // this order changes the layout of the output memo.
             if (firstIds.Count > 0) {
-                content.Append(this.wus(firstIds));
+                content.Append(this.BuildBloodExamsHtml(firstIds));
             }
             if (secondId != -1) {
-                content.Append(this.wvj(secondId));
+                content.Append(this.BuildFilaExamHtml(secondId));
             }
             if (thirdId != -1) {
-                content.Append(this.wvl(thirdId));
+                content.Append(this.BuildNekoExamHtml(thirdId));
             }
             if (fourthIds.Count > 0) {
-                content.Append(this.wq(fourthIds));
+                content.Append(this.BuildNyoExamsHtml(fourthIds));
             }
             if (fifthIds.Count > 0) {
-                content.Append(this.nak(fifthIds));
+                content.Append(this.BuildBenExamsHtml(fifthIds));
             }
             // All section text replaces a single placeholder in the outer template.
             return format.Replace((string)global::g.kk.anwa(), content.ToString());
         }
         
-        private global::System.String wus(global::System.Collections.Generic.List<global::System.Int32> ids) {
+        private global::System.String BuildBloodExamsHtml(global::System.Collections.Generic.List<global::System.Int32> ids) {
             global::System.Text.StringBuilder content = new global::System.Text.StringBuilder();
             global::System.String format = "";
             global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.aoeq() + global::w.ac.wG + (string)global::g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -485,17 +485,17 @@ namespace EvviZo {
             finally {
                 if (adapter != null) ((global::System.IDisposable)(adapter)).Dispose();
             }
-            format = this.wvf(format);
+            format = this.CleanTemplate(format);
             foreach (global::System.Int32 id in ids) {
                 // The one template is loaded once and reused for every id. wuh gets a copy of the
                 // reference, and the replacements inside it make new strings, so each id starts
                 // from the clean template.
-                content.Append(this.wuh(id, format));
+                content.Append(this.BuildBloodExamHtml(id, format));
             }
             return content.ToString();
         }
         
-        private global::System.String wuh(global::System.Int32 bloodExamId, global::System.String format) {
+        private global::System.String BuildBloodExamHtml(global::System.Int32 bloodExamId, global::System.String format) {
             global::System.Data.DataTable exams = new global::System.Data.DataTable();
             global::System.Data.SqlClient.SqlDataAdapter adapter = new global::System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + (string)global::g.kk.acfw() + Conversions.ToString(bloodExamId) + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1);
             try {
@@ -542,7 +542,7 @@ namespace EvviZo {
             }
         }
         
-        internal void a(DialogPrintSettingBloodCerti settings, global::System.Int32 targetId, global::System.Int32 mode) {
+        internal void PrintBloodCertificate(DialogPrintSettingBloodCerti settings, global::System.Int32 targetId, global::System.Int32 mode) {
             global::System.String layoutPath = global::System.IO.Path.GetFullPath(global::w.ac.PATH_RESOURCE_DIR + (string)global::g.kk.aoep());
             // A missing layout file stops printing before the wait cursor is set, so the cursor
             // never gets stuck.
@@ -552,11 +552,11 @@ namespace EvviZo {
                 return ;
             }
             this.Cursor = global::System.Windows.Forms.Cursors.WaitCursor;
-            global::C1.C1Report.C1Report report = this.a(layoutPath, settings, targetId, mode);
+            global::C1.C1Report.C1Report report = this.MakeBloodCertificate(layoutPath, settings, targetId, mode);
             // A null report means it could not be built, so printing is skipped. The cursor is
             // still restored, but an exception in either call would leave the wait cursor on.
             if (report != null) {
-                this.a(settings, report);
+                this.PrintCertificate(settings, report);
             }
             this.Cursor = global::System.Windows.Forms.Cursors.Default;
         }
@@ -570,7 +570,7 @@ namespace EvviZo {
             // refreshed, since the record may have changed.
             if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.anqs(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
-                this.wsh();
+                this.RefreshConsultDay();
             }
             else {
                 DialogKensaAddEdit dialog = new DialogKensaAddEdit(text, this.CurrentKarte, id);
@@ -590,10 +590,10 @@ namespace EvviZo {
             }
             global::System.String message = "";
             // The same check is made as in the blood-test editor. Here a success builds a message
-            // pair for wq(first, second, id) instead of opening the editor.
+            // pair for exportMemoMainLogic(first, second, id) instead of opening the editor.
             if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BloodExam, id, ref message)) {
                 global::System.Windows.Forms.MessageBox.Show(message, (string)global::g.kk.anqp(), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
-                this.wsh();
+                this.RefreshConsultDay();
             }
             else {
                 global::System.String first = (string)global::g.kk.anqq();

@@ -82,7 +82,7 @@ namespace EvviZo.Tests.Jobs
 		{
 			MDIParentStart main;
 			FormConsultHistory karte = OpenKarte(out main);
-			MethodInfo open = typeof(FormConsultHistory).GetMethod("a", Reflect.Any, null, new[] { typeof(int), typeof(int), typeof(string) }, null);
+			MethodInfo open = typeof(FormConsultHistory).GetMethod("AddSchema", Reflect.Any, null, new[] { typeof(int), typeof(int), typeof(string) }, null);
 			bool added;
 			using (ModalCloser closer = new ModalCloser())
 			{
