@@ -13,7 +13,7 @@ namespace EvviZo
 		/// Opens the basic-information dialog only after the licence check and a concurrency check
 		/// pass. Any failed check shows a message, reloads the screen through wtk and stops.
 		/// </summary>
-		private void yY(object NotUsed, EventArgs e)
+		private void BLastDayCheck_Click(object NotUsed, EventArgs e)
 		{
 			// The licence check comes first so that no database work is done without a valid
 			// licence.
@@ -97,7 +97,7 @@ namespace EvviZo
 		/// Same flow as the basic-information handler, applied to the inquiry table and its
 		/// timestamp column.
 		/// </summary>
-		private void yn(object NotUsed, EventArgs e)
+		private void BSetSickName_Click(object NotUsed, EventArgs e)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{

@@ -381,7 +381,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private void y8(object sender, global::System.EventArgs e)
+		private void HistoryButton4_Click(object sender, global::System.EventArgs e)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -391,7 +391,7 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 		}
 
-		private void wx(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		private void HistoryDropDownButton2_MouseClick(object sender, global::System.Windows.Forms.MouseEventArgs e)
 		{
 			var button = (DropDownButton)sender;
 			if (e.X >= button.Width - button.LinePosX)
@@ -408,7 +408,7 @@ namespace EvviZo
 
 				var items = new DropDownItems(location, button.Width + 30, keys.ToArray(), captions.ToArray());
 
-				items.FormClosed += __n6b86b273ff34fce19d6b804e;
+				items.FormClosed += OutputItems_FormClosed;
 				items.Show();
 			}
 			else
@@ -417,11 +417,11 @@ namespace EvviZo
 			}
 		}
 
-		private void yG(object sender, global::System.EventArgs e)
+		private void HistoryDropDownButton2_Click(object sender, global::System.EventArgs e)
 		{
 		}
 
-		private void t(object sender, global::System.Windows.Forms.FormClosedEventArgs e)
+		private void ConsultDaySelector_FormClosed(object sender, global::System.Windows.Forms.FormClosedEventArgs e)
 		{
 			var form = (FormSelectConsultDay)sender;
 			var isOk = form.is_ok;
@@ -496,13 +496,13 @@ namespace EvviZo
 			}
 		}
 
-		private void yH(object sender, global::System.EventArgs e)
+		private void HistoryButton10_Click(object sender, global::System.EventArgs e)
 		{
 			var dialog = new DialogSysCoordVFile(CurrentKarte.aao, CurrentKarte.c, GetShownConsultDate());
 			dialog.ShowDialog(this);
 		}
 
-		private void wc(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		private void ShowGridContextMenu(object sender, global::System.Windows.Forms.MouseEventArgs e)
 		{
 			var grid = (global::C1.Win.C1FlexGrid.C1FlexGrid)sender;
 			if (e.Button == global::System.Windows.Forms.MouseButtons.Right && grid.MouseRow >= grid.Rows.Fixed)

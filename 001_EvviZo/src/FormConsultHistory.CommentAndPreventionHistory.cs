@@ -394,7 +394,7 @@ namespace EvviZo
 				string vaccineName = w.ac.VAC_TYPE1_NAME;
 				string selectedDay = "";
 				var dialog = new DialogVaccineAddEdit(CurrentKarte, vaccineName, selectedDay, new string[] { w.ac.VAC_TYPE1_NAME, w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
-				dialog.FormClosed += new System.Windows.Forms.FormClosedEventHandler(h);
+				dialog.FormClosed += new System.Windows.Forms.FormClosedEventHandler(VaccineList_FormClosed);
 				dialog.ShowDialog(this);
 			}
 			IsNewToday = false;
@@ -559,7 +559,7 @@ namespace EvviZo
 					}
 
 					DialogFilariaAddEdit dialog = new DialogFilariaAddEdit(CurrentKarte, selectedDay, false);
-					dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(Q);
+					dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(FilariaAddEdit_FormClosing);
 					dialog.ShowDialog(this);
 				}
 			}
@@ -672,7 +672,7 @@ namespace EvviZo
 					return;
 				}
 				DialogFilariaAddEdit dialog = new DialogFilariaAddEdit(CurrentKarte, day, false);
-				dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(Q);
+				dialog.FormClosing += new System.Windows.Forms.FormClosingEventHandler(FilariaAddEdit_FormClosing);
 				dialog.ShowDialog(this);
 				//日付選択
 			}
@@ -686,7 +686,7 @@ namespace EvviZo
 			{
 				string selectedDay = "";
 				DialogFilariaAddEdit listDialog = new DialogFilariaAddEdit(CurrentKarte, selectedDay, true);
-				listDialog.FormClosed += new System.Windows.Forms.FormClosedEventHandler(G);
+				listDialog.FormClosed += new System.Windows.Forms.FormClosedEventHandler(FilariaList_FormClosed);
 				listDialog.ShowDialog(this);
 			}
 			IsNewToday = false;

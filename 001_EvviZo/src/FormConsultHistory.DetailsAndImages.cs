@@ -39,7 +39,7 @@ namespace EvviZo
             DialogFilariaAddEdit frm1 = new DialogFilariaAddEdit(CurrentKarte, p_target, false);
             // Q runs when the dialog starts closing, reloading the visit's filaria rows into FilariaTable
             // before control returns here.
-            frm1.FormClosing += new FormClosingEventHandler(Q);
+            frm1.FormClosing += new FormClosingEventHandler(FilariaAddEdit_FormClosing);
             frm1.ShowDialog(this);
             // The list for this target is refreshed only when the dialog reports a registration; a
             // cancelled dialog leaves it as it was.
@@ -70,7 +70,7 @@ namespace EvviZo
             // ノミデータ取得
             DialogNomiAddEdit frm1 = new DialogNomiAddEdit(CurrentKarte, p_target, false);
             // The closing handler reloads the flea rows into NomiTable for the current visit.
-            frm1.FormClosing += new FormClosingEventHandler(__n7902699be42c8a8e46fbbb45);
+            frm1.FormClosing += new FormClosingEventHandler(NomiAddEdit_FormClosing);
             frm1.ShowDialog(this);
             if (frm1.is_registered)
             {
@@ -101,7 +101,7 @@ namespace EvviZo
                 // 去勢・避妊データ取得
                 DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(CurrentKarte.w, p_target);
                 // W reloads the neutering rows into KyokenTable as the dialog closes.
-                frm2.FormClosing += new FormClosingEventHandler(W);
+                frm2.FormClosing += new FormClosingEventHandler(KyokenAddEdit_FormClosing);
                 frm2.ShowDialog(this);
                 // exb is the dialog's flag that something was saved; only then is the target
                 // reloaded.

@@ -982,7 +982,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(object sender, global::C1.Win.C1Command.SelectedIndexChangingEventArgs e)
+		private void C1DockingTab1_SelectedIndexChanging(object sender, global::C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
 			bool flag = global::w.EtcFunction.xhh();
 			if (flag)
@@ -995,7 +995,7 @@ namespace EvviZo
 			}
 		}
 
-		private void a(object sender, global::C1.Win.C1Command.MeasureTabEventArgs e)
+		private void SetTabWidth(object sender, global::C1.Win.C1Command.MeasureTabEventArgs e)
 		{
 			e.Width = checked((int)Math.Round((double)(84f * MDIParentStart.APPSIZE)));
 		}

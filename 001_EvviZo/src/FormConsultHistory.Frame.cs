@@ -365,7 +365,7 @@ namespace EvviZo
             internal static void SetVaccineDialog(object owner, DialogVaccineAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.b);
+                var handler = new FormClosingEventHandler(form.VaccineDialog_FormClosing);
                 if (form.mte is not null)
                 {
                     form.mte.FormClosing -= handler;
@@ -386,7 +386,7 @@ namespace EvviZo
             internal static void SetSecondVaccineDialog(object owner, DialogVaccineAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.q);
+                var handler = new FormClosingEventHandler(form.SecondVaccineDialog_FormClosing);
                 if (form.mtf is not null)
                 {
                     form.mtf.FormClosing -= handler;
@@ -407,7 +407,7 @@ namespace EvviZo
             internal static void SetKyokenDialog(object owner, DialogKyokenAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.__n6b86b273ff34fce19d6b804e);
+                var handler = new FormClosingEventHandler(form.KyokenAddEdit_FormClosing);
                 if (form.mtg is not null)
                 {
                     form.mtg.FormClosing -= handler;
@@ -428,7 +428,7 @@ namespace EvviZo
             internal static void SetFilariaDialog(object owner, DialogFilariaAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.Q);
+                var handler = new FormClosingEventHandler(form.FilariaAddEdit_FormClosing);
                 if (form.mth is not null)
                 {
                     form.mth.FormClosing -= handler;
@@ -449,7 +449,7 @@ namespace EvviZo
             internal static void SetSecondFilariaDialog(object owner, DialogFilariaAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.s);
+                var handler = new FormClosingEventHandler(form.FilariaAddEdit_FormClosing);
                 if (form.mti is not null)
                 {
                     form.mti.FormClosing -= handler;
@@ -470,7 +470,7 @@ namespace EvviZo
             internal static void SetNomiDialog(object owner, DialogNomiAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.__n7902699be42c8a8e46fbbb45);
+                var handler = new FormClosingEventHandler(form.NomiAddEdit_FormClosing);
                 if (form.mtj is not null)
                 {
                     form.mtj.FormClosing -= handler;
@@ -491,7 +491,7 @@ namespace EvviZo
             internal static void SetSecondNomiDialog(object owner, DialogNomiAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.y);
+                var handler = new FormClosingEventHandler(form.NomiAddEdit_FormClosing);
                 if (form.mtk is not null)
                 {
                     form.mtk.FormClosing -= handler;
@@ -584,7 +584,7 @@ namespace EvviZo
             internal static void SetBenExamDialog(object owner, DialogBenExamAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.G);
+                var handler = new FormClosingEventHandler(form.DialogBenExamAddEdit_Closing);
                 if (form.mtq is not null)
                 {
                     form.mtq.FormClosing -= handler;
@@ -605,7 +605,7 @@ namespace EvviZo
             internal static void SetSecondBenExamDialog(object owner, DialogBenExamAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.H);
+                var handler = new FormClosingEventHandler(form.DialogBenExamAddEdit_Closing);
                 if (form.mtr is not null)
                 {
                     form.mtr.FormClosing -= handler;
@@ -626,7 +626,7 @@ namespace EvviZo
             internal static void SetCommentDialog(object owner, DialogConsultCommentAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.r);
+                var handler = new FormClosingEventHandler(form.DialogConsultComment_FormClosing);
                 if (form.mts is not null)
                 {
                     form.mts.FormClosing -= handler;
@@ -647,7 +647,7 @@ namespace EvviZo
             internal static void SetSecondCommentDialog(object owner, DialogConsultCommentAddEdit value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosingEventHandler(form.z);
+                var handler = new FormClosingEventHandler(form.DialogConsultComment_FormClosing);
                 if (form.mtt is not null)
                 {
                     form.mtt.FormClosing -= handler;
@@ -780,7 +780,7 @@ namespace EvviZo
             internal static void SetDateDropDown(object owner, DropDownSelectDate value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosedEventHandler(form.a);
+                var handler = new FormClosedEventHandler(form.frm_item_va_FormClosed);
                 if (form.mum is not null)
                 {
                     form.mum.FormClosed -= handler;
@@ -801,7 +801,7 @@ namespace EvviZo
             internal static void SetConsultDaySelector(object owner, FormSelectConsultDay value)
             {
                 var form = (FormConsultHistory)owner;
-                var handler = new FormClosedEventHandler(form.__n7902699be42c8a8e46fbbb45);
+                var handler = new FormClosedEventHandler(form.frm_selectday_va_FormClosed);
                 if (form.mus is not null)
                 {
                     form.mus.FormClosed -= handler;

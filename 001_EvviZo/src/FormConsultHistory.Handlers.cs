@@ -345,8 +345,8 @@ namespace EvviZo
 
 		private void DropDownClosed(object sender, FormClosedEventArgs e)
 		{
-			// CallCommand offers the same list as the output button's wx.
-			__n6b86b273ff34fce19d6b804e(sender, e);
+			// CallCommand offers the same list as the output button's HistoryDropDownButton2_MouseClick.
+			OutputItems_FormClosed(sender, e);
 		}
 
 		private void FormClosed_selectedDayNomi(object sender, FormClosingEventArgs e)
@@ -419,7 +419,7 @@ namespace EvviZo
 			mzx = ScrollDailyKarte(mzx, 20);
 		}
 
-		private void __nd4735e3a265e16eee03f5971(object sender, PaintEventArgs e)
+		private void buttonProjectDate_Paint(object sender, PaintEventArgs e)
 		{
 		}
 
@@ -469,7 +469,7 @@ namespace EvviZo
 		private void btnAairy_Click(object sender, EventArgs e)
 		{
 			// The pet's allergies are kept in the karte's basic information (DialogEkarteBasicInfo).
-			yY(sender, e);
+			BLastDayCheck_Click(sender, e);
 		}
 
 		private void btnReloadRep_Click(object sender, EventArgs e)
@@ -514,7 +514,7 @@ namespace EvviZo
 		{
 		}
 
-		private void d4(object sender, EventArgs e)
+		private void HistoryButton6_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -522,23 +522,8 @@ namespace EvviZo
 		{
 		}
 
-		private void dC(object sender, EventArgs e)
+		private void HistoryButton7_Click(object sender, EventArgs e)
 		{
-		}
-
-		private void dD(object sender, EventArgs e)
-		{
-			HideLabelToolTip(sender, e);
-		}
-
-		private void dU(object sender, EventArgs e)
-		{
-			label_EnabledChanged(sender, e);
-		}
-
-		private void dV(object sender, EventArgs e)
-		{
-			label_EnabledChanged(sender, e);
 		}
 
 		private void dailyWebBrowser_DocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs e)
@@ -548,10 +533,10 @@ namespace EvviZo
 
 		private void dailyWebBrowser_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e)
 		{
-			F(sender, e);
+			WebBrowser1_PreviewKeyDown(sender, e);
 		}
 
-		private void df(object sender, EventArgs e)
+		private void HistoryButton2_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -567,12 +552,7 @@ namespace EvviZo
 			ShowConsultDay(GetShownConsultDate());
 		}
 
-		private void dp(object sender, EventArgs e)
-		{
-			HideLabelToolTip(sender, e);
-		}
-
-		private void eQ(object sender, EventArgs e)
+		private void HistoryButton9_Click(object sender, EventArgs e)
 		{
 			// The comment (consultation record) of the day shown, beside the comment panel: edited
 			// when the day has one, else added.
@@ -968,17 +948,12 @@ namespace EvviZo
 			OpenFilaExamCertificateSetting(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
-		private void g5(object sender, EventArgs e)
+		private void BPet_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void gX(object sender, EventArgs e)
+		private void HistoryButton11_Click(object sender, EventArgs e)
 		{
-		}
-
-		private void h(object sender, FormClosingEventArgs e)
-		{
-			FilariaExamAdd_FormClosing(sender, e);
 		}
 
 		private void historyGrid_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
@@ -1065,11 +1040,11 @@ namespace EvviZo
 			lblEdTerm.Text = date.Text;
 		}
 
-		private void nat(object sender, EventArgs e)
+		private void buttonProjectDate_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void nbb(object sender, EventArgs e)
+		private void BLastDayCheckClear_Click(object sender, EventArgs e)
 		{
 			// Clears the last-day check's days and treatment kind.
 			FromLastDays.Text = "";
@@ -1167,17 +1142,17 @@ namespace EvviZo
 			selectDay.Show();
 		}
 
-		private void sJ(object sender, EventArgs e)
+		private void BSearchcb_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void sX(object sender, EventArgs e)
+		private void HistoryGrid2_SelChange(object sender, EventArgs e)
 		{
 		}
 
 		private void tab_MeasureTab(object sender, C1.Win.C1Command.MeasureTabEventArgs e)
 		{
-			a(sender, e);
+			SetTabWidth(sender, e);
 		}
 
 		private void tab_SelectedIndexChanged(object sender, EventArgs e)
@@ -1216,12 +1191,7 @@ namespace EvviZo
 			dropDown.Show();
 		}
 
-		private void w4(object sender, KeyPressEventArgs e)
-		{
-			DateTextBox_KeyPress(sender, e);
-		}
-
-		private void wj(object sender, EventArgs e)
+		private void HistoryButton1_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -1229,7 +1199,7 @@ namespace EvviZo
 		{
 		}
 
-		private void y1(object sender, EventArgs e)
+		private void BCableFilter_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -1237,7 +1207,7 @@ namespace EvviZo
 		{
 		}
 
-		private void y5(object sender, EventArgs e)
+		private void BFilter_Click(object sender, EventArgs e)
 		{
 			// The kinds of entry the karte shows are chosen below the filter button; the karte of the
 			// day is shown again with them.
@@ -1261,53 +1231,38 @@ namespace EvviZo
 			ShowConsultDay(GetShownConsultDate());
 		}
 
-		private void y7(object sender, EventArgs e)
-		{
-			HideLabelToolTip(sender, e);
-		}
-
-		private void yB(object sender, EventArgs e)
+		private void HistoryGrid_SelChange(object sender, EventArgs e)
 		{
 		}
 
-		private void yF(object sender, EventArgs e)
-		{
-			DateTextBox_Leave(sender, e);
-		}
-
-		private void yJ(object sender, EventArgs e)
+		private void CableFilOut_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yK(object sender, EventArgs e)
+		private void SortKeyCB_TextChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yL(object sender, EventArgs e)
+		private void FilOptTri_CheckedChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yQ(object sender, EventArgs e)
-		{
-			label_EnabledChanged(sender, e);
-		}
-
-		private void yR(object sender, EventArgs e)
+		private void SickNameHiSearch_Click(object sender, EventArgs e)
 		{
 			// The disease name is chosen from the diagnosis list into its box.
 			TextBox sickName = SickNameHi;
 			new DialogDiagnosisList(ref sickName).ShowDialog(this);
 		}
 
-		private void yU(object sender, EventArgs e)
+		private void FilOptVie_CheckedChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yV(object sender, EventArgs e)
+		private void BCopy_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yW(object sender, EventArgs e)
+		private void HistoryButton3_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -1315,15 +1270,15 @@ namespace EvviZo
 		{
 		}
 
-		private void yb(object sender, EventArgs e)
+		private void HistoryComboBox1_Enter(object sender, EventArgs e)
 		{
 		}
 
-		private void yc(object sender, EventArgs e)
+		private void HistoryGrid1_SelChange(object sender, EventArgs e)
 		{
 		}
 
-		private void yd(object sender, EventArgs e)
+		private void SortKeyCB_SelectionChangeCommitted(object sender, EventArgs e)
 		{
 		}
 
@@ -1392,105 +1347,53 @@ namespace EvviZo
 			}
 		}
 
-		private void yg(object sender, EventArgs e)
-		{
-			DateTextBox_Enter(sender, e);
-		}
-
-		private void yo(object sender, EventArgs e)
+		private void FilOptAll_CheckedChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yq(object sender, EventArgs e)
+		private void Panel15_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yr(object sender, EventArgs e)
+		private void BHos_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void ys(object sender, EventArgs e)
+		private void SortKeyCB_DropDownClosed(object sender, EventArgs e)
 		{
 		}
 
-		private void yv(object sender, EventArgs e)
+		private void HistoryButton5_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yw(object sender, EventArgs e)
+		private void HistoryButton8_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yx(object sender, EventArgs e)
+		private void BSearch_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yy(object sender, EventArgs e)
+		private void SortKeyCB_SelectedIndexChanged(object sender, EventArgs e)
 		{
 		}
 
-		// Handlers of the dialogs and grids under the obfuscated names the wrappers and Accessors use.
-
-		private void E(object sender, PaintEventArgs e)
-		{
-			OverlayPaint(sender, e);
-		}
-
-		private void W(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
-		{
-			Grid_BeforeMouseDown(sender, e);
-		}
-
-		private void h(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
-		{
-			GridRangeEvent(sender, e);
-		}
-
-		private void w9(object sender, MouseEventArgs e)
+		private void HistoryDropDownButton1_MouseClick(object sender, MouseEventArgs e)
 		{
 		}
 
-		private void G(object sender, FormClosingEventArgs e)
-		{
-			DialogBenExamAddEdit_Closing(sender, e);
-		}
-
-		private void G(object sender, FormClosedEventArgs e)
+		private void FilariaList_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			// The filaria list may have changed records: the day shown is read again.
 			RefreshConsultDay();
 		}
 
-		private void H(object sender, FormClosingEventArgs e)
+		private void OutputItems_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			DialogBenExamAddEdit_Closing(sender, e);
-		}
-
-		private void Q(object sender, FormClosingEventArgs e)
-		{
-			FilariaAddEdit_FormClosing(sender, e);
-		}
-
-		private void s(object sender, FormClosingEventArgs e)
-		{
-			FilariaAddEdit_FormClosing(sender, e);
-		}
-
-		private void W(object sender, FormClosingEventArgs e)
-		{
-			KyokenAddEdit_FormClosing(sender, e);
-		}
-
-		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosingEventArgs e)
-		{
-			KyokenAddEdit_FormClosing(sender, e);
-		}
-
-		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosedEventArgs e)
-		{
-			// The choice of the output button's list (wx; DropDownItems hands back the key's last
+			// The choice of the output button's list (HistoryDropDownButton2_MouseClick; DropDownItems hands back the key's last
 			// character): the first puts the karte out at once, as the button itself does; the
-			// second asks for the consult day first, whose calendar hands it on (t).
+			// second asks for the consult day first, whose calendar hands it on (ConsultDaySelector_FormClosed).
 			DropDownItems items = (DropDownItems)sender;
 			string choice = items.ret;
 			System.Drawing.Point location = items.Location;
@@ -1503,73 +1406,38 @@ namespace EvviZo
 			{
 				FormSelectConsultDay selectDay = new FormSelectConsultDay();
 				selectDay.Location = location;
-				selectDay.FormClosed += t;
+				selectDay.FormClosed += ConsultDaySelector_FormClosed;
 				selectDay.Show();
 			}
 		}
 
-		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosingEventArgs e)
-		{
-			NomiAddEdit_FormClosing(sender, e);
-		}
-
-		private void y(object sender, FormClosingEventArgs e)
-		{
-			NomiAddEdit_FormClosing(sender, e);
-		}
-
-		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosedEventArgs e)
-		{
-			frm_selectday_va_FormClosed(sender, e);
-		}
-
-		private void a(object sender, FormClosedEventArgs e)
-		{
-			frm_item_va_FormClosed(sender, e);
-		}
-
-		private void b(object sender, FormClosingEventArgs e)
+		private void VaccineDialog_FormClosing(object sender, FormClosingEventArgs e)
 		{
 			// The vaccine dialog's closing, as the other records' dialogs' (FilariaAddEdit_FormClosing):
 			// the vaccine is saved and its certificate offered.
 			ShowVaccineCertificate((DialogVaccineAddEdit)sender);
 		}
 
-		private void q(object sender, FormClosingEventArgs e)
+		private void SecondVaccineDialog_FormClosing(object sender, FormClosingEventArgs e)
 		{
 			// The vaccine dialog's closing, as the other records' dialogs' (FilariaAddEdit_FormClosing):
 			// the vaccine is saved and its certificate offered.
 			ShowVaccineCertificate((DialogVaccineAddEdit)sender);
 		}
 
-		private void r(object sender, FormClosingEventArgs e)
-		{
-			DialogConsultComment_FormClosing(sender, e);
-		}
-
-		private void z(object sender, FormClosingEventArgs e)
-		{
-			DialogConsultComment_FormClosing(sender, e);
-		}
-
-		private void h(object sender, FormClosedEventArgs e)
+		private void VaccineList_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			// The vaccine list may have changed records: the day shown is read again.
 			RefreshConsultDay();
 		}
 
-		private void __n2c624232cdd221771294dfbb(object sender, FormClosingEventArgs e)
-		{
-			NyoExamAddEdit_FormClosing(sender, e);
-		}
-
-		private void wi(object sender, KeyPressEventArgs e)
+		private void txt_FilterKeyword_KeyPress(object sender, KeyPressEventArgs e)
 		{
 			// Enter in the keyword box filters as the filter button does.
 			if (e.KeyChar == (char)Keys.Enter)
 			{
 				e.Handled = true;
-				y5(BFilter, EventArgs.Empty);
+				BFilter_Click(BFilter, EventArgs.Empty);
 			}
 		}
 
@@ -1612,11 +1480,6 @@ namespace EvviZo
 		{
 			// The karte of the day shown is read again.
 			ShowConsultDay(GetShownConsultDate());
-		}
-
-		private void wq(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
-		{
-			a(sender, e);
 		}
 
 		// WM_SETREDRAW stops and restarts the drawing of a control while it is refilled.

@@ -99,14 +99,14 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryLabel11 != null) {
-					_HistoryLabel11.MouseLeave -= dp;
-					_HistoryLabel11.MouseEnter -= dU;
+					_HistoryLabel11.MouseLeave -= HideLabelToolTip;
+					_HistoryLabel11.MouseEnter -= label_EnabledChanged;
 				}
 
 				_HistoryLabel11 = value;
 				if (_HistoryLabel11 != null) {
-					_HistoryLabel11.MouseLeave += dp;
-					_HistoryLabel11.MouseEnter += dU;
+					_HistoryLabel11.MouseLeave += HideLabelToolTip;
+					_HistoryLabel11.MouseEnter += label_EnabledChanged;
 				}
 			}
 		}
@@ -164,16 +164,16 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryTextBox2 != null) {
-					_HistoryTextBox2.KeyPress -= w4;
-					_HistoryTextBox2.Leave -= yF;
-					_HistoryTextBox2.Enter -= yg;
+					_HistoryTextBox2.KeyPress -= DateTextBox_KeyPress;
+					_HistoryTextBox2.Leave -= DateTextBox_Leave;
+					_HistoryTextBox2.Enter -= DateTextBox_Enter;
 				}
 
 				_HistoryTextBox2 = value;
 				if (_HistoryTextBox2 != null) {
-					_HistoryTextBox2.KeyPress += w4;
-					_HistoryTextBox2.Leave += yF;
-					_HistoryTextBox2.Enter += yg;
+					_HistoryTextBox2.KeyPress += DateTextBox_KeyPress;
+					_HistoryTextBox2.Leave += DateTextBox_Leave;
+					_HistoryTextBox2.Enter += DateTextBox_Enter;
 				}
 			}
 		}
@@ -183,12 +183,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryGrid1 != null) {
-					_HistoryGrid1.SelChange -= yc;
+					_HistoryGrid1.SelChange -= HistoryGrid1_SelChange;
 				}
 
 				_HistoryGrid1 = value;
 				if (_HistoryGrid1 != null) {
-					_HistoryGrid1.SelChange += yc;
+					_HistoryGrid1.SelChange += HistoryGrid1_SelChange;
 				}
 			}
 		}
@@ -222,12 +222,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton1 != null) {
-					_HistoryButton1.Click -= wj;
+					_HistoryButton1.Click -= HistoryButton1_Click;
 				}
 
 				_HistoryButton1 = value;
 				if (_HistoryButton1 != null) {
-					_HistoryButton1.Click += wj;
+					_HistoryButton1.Click += HistoryButton1_Click;
 				}
 			}
 		}
@@ -269,14 +269,14 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryLabelEx5 != null) {
-					_HistoryLabelEx5.MouseLeave -= y7;
-					_HistoryLabelEx5.MouseEnter -= yQ;
+					_HistoryLabelEx5.MouseLeave -= HideLabelToolTip;
+					_HistoryLabelEx5.MouseEnter -= label_EnabledChanged;
 				}
 
 				_HistoryLabelEx5 = value;
 				if (_HistoryLabelEx5 != null) {
-					_HistoryLabelEx5.MouseLeave += y7;
-					_HistoryLabelEx5.MouseEnter += yQ;
+					_HistoryLabelEx5.MouseLeave += HideLabelToolTip;
+					_HistoryLabelEx5.MouseEnter += label_EnabledChanged;
 				}
 			}
 		}
@@ -350,12 +350,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryComboBox1 != null) {
-					_HistoryComboBox1.Enter -= yb;
+					_HistoryComboBox1.Enter -= HistoryComboBox1_Enter;
 				}
 
 				_HistoryComboBox1 = value;
 				if (_HistoryComboBox1 != null) {
-					_HistoryComboBox1.Enter += yb;
+					_HistoryComboBox1.Enter += HistoryComboBox1_Enter;
 				}
 			}
 		}
@@ -381,12 +381,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton2 != null) {
-					_HistoryButton2.Click -= df;
+					_HistoryButton2.Click -= HistoryButton2_Click;
 				}
 
 				_HistoryButton2 = value;
 				if (_HistoryButton2 != null) {
-					_HistoryButton2.Click += df;
+					_HistoryButton2.Click += HistoryButton2_Click;
 				}
 			}
 		}
@@ -396,12 +396,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton3 != null) {
-					_HistoryButton3.Click -= yW;
+					_HistoryButton3.Click -= HistoryButton3_Click;
 				}
 
 				_HistoryButton3 = value;
 				if (_HistoryButton3 != null) {
-					_HistoryButton3.Click += yW;
+					_HistoryButton3.Click += HistoryButton3_Click;
 				}
 			}
 		}
@@ -411,12 +411,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton4 != null) {
-					_HistoryButton4.Click -= y8;
+					_HistoryButton4.Click -= HistoryButton4_Click;
 				}
 
 				_HistoryButton4 = value;
 				if (_HistoryButton4 != null) {
-					_HistoryButton4.Click += y8;
+					_HistoryButton4.Click += HistoryButton4_Click;
 				}
 			}
 		}
@@ -426,12 +426,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton5 != null) {
-					_HistoryButton5.Click -= yv;
+					_HistoryButton5.Click -= HistoryButton5_Click;
 				}
 
 				_HistoryButton5 = value;
 				if (_HistoryButton5 != null) {
-					_HistoryButton5.Click += yv;
+					_HistoryButton5.Click += HistoryButton5_Click;
 				}
 			}
 		}
@@ -465,12 +465,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryDropDownButton1 != null) {
-					_HistoryDropDownButton1.MouseClick -= w9;
+					_HistoryDropDownButton1.MouseClick -= HistoryDropDownButton1_MouseClick;
 				}
 
 				_HistoryDropDownButton1 = value;
 				if (_HistoryDropDownButton1 != null) {
-					_HistoryDropDownButton1.MouseClick += w9;
+					_HistoryDropDownButton1.MouseClick += HistoryDropDownButton1_MouseClick;
 				}
 			}
 		}
@@ -480,12 +480,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton6 != null) {
-					_HistoryButton6.Click -= d4;
+					_HistoryButton6.Click -= HistoryButton6_Click;
 				}
 
 				_HistoryButton6 = value;
 				if (_HistoryButton6 != null) {
-					_HistoryButton6.Click += d4;
+					_HistoryButton6.Click += HistoryButton6_Click;
 				}
 			}
 		}
@@ -495,12 +495,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton7 != null) {
-					_HistoryButton7.Click -= dC;
+					_HistoryButton7.Click -= HistoryButton7_Click;
 				}
 
 				_HistoryButton7 = value;
 				if (_HistoryButton7 != null) {
-					_HistoryButton7.Click += dC;
+					_HistoryButton7.Click += HistoryButton7_Click;
 				}
 			}
 		}
@@ -510,12 +510,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton8 != null) {
-					_HistoryButton8.Click -= yw;
+					_HistoryButton8.Click -= HistoryButton8_Click;
 				}
 
 				_HistoryButton8 = value;
 				if (_HistoryButton8 != null) {
-					_HistoryButton8.Click += yw;
+					_HistoryButton8.Click += HistoryButton8_Click;
 				}
 			}
 		}
@@ -549,12 +549,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton9 != null) {
-					_HistoryButton9.Click -= eQ;
+					_HistoryButton9.Click -= HistoryButton9_Click;
 				}
 
 				_HistoryButton9 = value;
 				if (_HistoryButton9 != null) {
-					_HistoryButton9.Click += eQ;
+					_HistoryButton9.Click += HistoryButton9_Click;
 				}
 			}
 		}
@@ -572,12 +572,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton10 != null) {
-					_HistoryButton10.Click -= yH;
+					_HistoryButton10.Click -= HistoryButton10_Click;
 				}
 
 				_HistoryButton10 = value;
 				if (_HistoryButton10 != null) {
-					_HistoryButton10.Click += yH;
+					_HistoryButton10.Click += HistoryButton10_Click;
 				}
 			}
 		}
@@ -587,14 +587,14 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryDropDownButton2 != null) {
-					_HistoryDropDownButton2.MouseClick -= wx;
-					_HistoryDropDownButton2.Click -= yG;
+					_HistoryDropDownButton2.MouseClick -= HistoryDropDownButton2_MouseClick;
+					_HistoryDropDownButton2.Click -= HistoryDropDownButton2_Click;
 				}
 
 				_HistoryDropDownButton2 = value;
 				if (_HistoryDropDownButton2 != null) {
-					_HistoryDropDownButton2.MouseClick += wx;
-					_HistoryDropDownButton2.Click += yG;
+					_HistoryDropDownButton2.MouseClick += HistoryDropDownButton2_MouseClick;
+					_HistoryDropDownButton2.Click += HistoryDropDownButton2_Click;
 				}
 			}
 		}
@@ -604,18 +604,18 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryGrid2 != null) {
-					_HistoryGrid2.Paint -= E;
-					_HistoryGrid2.BeforeMouseDown -= W;
-					_HistoryGrid2.BeforeSelChange -= h;
-					_HistoryGrid2.SelChange -= sX;
+					_HistoryGrid2.Paint -= OverlayPaint;
+					_HistoryGrid2.BeforeMouseDown -= Grid_BeforeMouseDown;
+					_HistoryGrid2.BeforeSelChange -= GridRangeEvent;
+					_HistoryGrid2.SelChange -= HistoryGrid2_SelChange;
 				}
 
 				_HistoryGrid2 = value;
 				if (_HistoryGrid2 != null) {
-					_HistoryGrid2.Paint += E;
-					_HistoryGrid2.BeforeMouseDown += W;
-					_HistoryGrid2.BeforeSelChange += h;
-					_HistoryGrid2.SelChange += sX;
+					_HistoryGrid2.Paint += OverlayPaint;
+					_HistoryGrid2.BeforeMouseDown += Grid_BeforeMouseDown;
+					_HistoryGrid2.BeforeSelChange += GridRangeEvent;
+					_HistoryGrid2.SelChange += HistoryGrid2_SelChange;
 				}
 			}
 		}
@@ -633,12 +633,12 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				if (_HistoryButton11 != null) {
-					_HistoryButton11.Click -= gX;
+					_HistoryButton11.Click -= HistoryButton11_Click;
 				}
 
 				_HistoryButton11 = value;
 				if (_HistoryButton11 != null) {
-					_HistoryButton11.Click += gX;
+					_HistoryButton11.Click += HistoryButton11_Click;
 				}
 			}
 		}

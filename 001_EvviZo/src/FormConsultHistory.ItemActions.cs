@@ -623,7 +623,7 @@ namespace EvviZo
             {
                 using (var frm_filariaexamadd = new DialogFilariaExamAdd(CurrentKarte.w, haqrdno))
                 {
-                    frm_filariaexamadd.FormClosing += h;
+                    frm_filariaexamadd.FormClosing += FilariaExamAdd_FormClosing;
                     frm_filariaexamadd.ShowDialog();
                     if (frm_filariaexamadd.m_is_regist)
                     {
@@ -659,7 +659,7 @@ namespace EvviZo
             if (!EnsureConsultHistory(haqrdno))
                 return;
             var close_form = new DialogNyoExamAddEdit(haqrdno, NyoExamItems);
-            close_form.FormClosing += __n2c624232cdd221771294dfbb;
+            close_form.FormClosing += NyoExamAddEdit_FormClosing;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
@@ -672,7 +672,7 @@ namespace EvviZo
             if (!EnsureConsultHistory(haqrdno))
                 return;
             var close_form = new DialogBenExamAddEdit(haqrdno);
-            close_form.FormClosing += G;
+            close_form.FormClosing += DialogBenExamAddEdit_Closing;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {

@@ -1089,7 +1089,7 @@ namespace EvviZo
 			}
 		}
 
-		// yH, EditConsultComment, OpenNomiEdit, KensaEdit_Click
+		// HistoryButton10_Click, EditConsultComment, OpenNomiEdit, KensaEdit_Click
 		private string GetShownConsultDate()
 		{
 			return ekarteConsultDateLabel.Text;
@@ -1135,7 +1135,7 @@ namespace EvviZo
 			imageDataPageCountLabel.Text = "";
 		}
 
-		// yn,
+		// BSetSickName_Click,
 		private void wtk()
 		{
 			throw new NotSupportedException("FormConsultHistory.wtk");

@@ -352,7 +352,7 @@ namespace EvviZo
 			this.Cursor = System.Windows.Forms.Cursors.Default;
 		}
 
-		private void F(object sender, System.Windows.Forms.PreviewKeyDownEventArgs e)
+		private void WebBrowser1_PreviewKeyDown(object sender, System.Windows.Forms.PreviewKeyDownEventArgs e)
 		{
 			if (e.KeyCode == System.Windows.Forms.Keys.F8 && global::w.EtcFunction.xet() == global::w.ac.ProductType.Enterprise)
 			{

@@ -153,8 +153,8 @@ namespace EvviZo
                 // Each handler goes into a local first so that -= and += use the same delegate.
                 // Delegates compare equal by target and method, so removing this one detaches
                 // exactly what was attached earlier.
-                EventHandler eventHandler = dD;
-                EventHandler eventHandler2 = dV;
+                EventHandler eventHandler = HideLabelToolTip;
+                EventHandler eventHandler2 = label_EnabledChanged;
                 // The old control loses its handlers before it is replaced. Otherwise it would
                 // keep raising into this form, and assigning the same control twice would
                 // subscribe it twice.
@@ -247,7 +247,7 @@ namespace EvviZo
                 // Click on this button is the only event wired here. Controls whose properties
                 // have no handler code, such as BRecheck and BDelete, receive no events through
                 // this file.
-                EventHandler eventHandler = yx;
+                EventHandler eventHandler = BSearch_Click;
                 if (withEventsField_BSearch != null)
                 {
                     withEventsField_BSearch.Click -= eventHandler;
@@ -268,7 +268,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = sJ;
+                EventHandler eventHandler = BSearchcb_Click;
                 if (withEventsField_BSearchcb != null)
                 {
                     withEventsField_BSearchcb.Click -= eventHandler;
@@ -373,7 +373,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = g5;
+                EventHandler eventHandler = BPet_Click;
                 if (withEventsField_BPet != null)
                 {
                     withEventsField_BPet.Click -= eventHandler;
@@ -394,7 +394,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yr;
+                EventHandler eventHandler = BHos_Click;
                 if (withEventsField_BHos != null)
                 {
                     withEventsField_BHos.Click -= eventHandler;
@@ -454,10 +454,10 @@ namespace EvviZo
                 // Four handlers are wired to this combo box. A single pick from the list can raise
                 // SelectedIndexChanged, SelectionChangeCommitted, DropDownClosed and TextChanged
                 // in turn, so these handlers must tolerate running back to back for one change.
-                EventHandler eventHandler = yy;
-                EventHandler eventHandler2 = yd;
-                EventHandler eventHandler3 = ys;
-                EventHandler eventHandler4 = yK;
+                EventHandler eventHandler = SortKeyCB_SelectedIndexChanged;
+                EventHandler eventHandler2 = SortKeyCB_SelectionChangeCommitted;
+                EventHandler eventHandler3 = SortKeyCB_DropDownClosed;
+                EventHandler eventHandler4 = SortKeyCB_TextChanged;
                 if (withEventsField_SortKeyCB != null)
                 {
                     // Removal happens in the same order as the attach below. Every event attached
@@ -504,7 +504,7 @@ namespace EvviZo
             {
                 // A click handler is attached to a panel, so clicking the panel itself is treated
                 // as an action.
-                EventHandler eventHandler = yq;
+                EventHandler eventHandler = Panel15_Click;
                 if (withEventsField_Panel15 != null)
                 {
                     withEventsField_Panel15.Click -= eventHandler;
@@ -561,7 +561,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yV;
+                EventHandler eventHandler = BCopy_Click;
                 if (withEventsField_BCopy != null)
                 {
                     withEventsField_BCopy.Click -= eventHandler;
@@ -584,7 +584,7 @@ namespace EvviZo
             {
                 // SelChange can be raised repeatedly while the selection is being dragged or
                 // changed from code, and not only once per user click.
-                EventHandler eventHandler = yB;
+                EventHandler eventHandler = HistoryGrid_SelChange;
                 if (withEventsField_HistoryGrid != null)
                 {
                     withEventsField_HistoryGrid.SelChange -= eventHandler;
@@ -677,7 +677,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = y5;
+                EventHandler eventHandler = BFilter_Click;
                 if (withEventsField_BFilter != null)
                 {
                     withEventsField_BFilter.Click -= eventHandler;
@@ -700,7 +700,7 @@ namespace EvviZo
             {
                 // KeyPress is raised for character keys only, so this handler sees Enter but not
                 // arrow keys.
-                KeyPressEventHandler keyPressEventHandler = wi;
+                KeyPressEventHandler keyPressEventHandler = txt_FilterKeyword_KeyPress;
                 if (withEventsField_txt_FilterKeyword != null)
                 {
                     withEventsField_txt_FilterKeyword.KeyPress -= keyPressEventHandler;
@@ -736,7 +736,7 @@ namespace EvviZo
                 // CheckedChanged is raised both on the button being cleared and on the one being
                 // set. Switching between the FilOpt buttons therefore runs two of these handlers,
                 // and each handler needs to check Checked.
-                EventHandler eventHandler = yo;
+                EventHandler eventHandler = FilOptAll_CheckedChanged;
                 if (withEventsField_FilOptAll != null)
                 {
                     withEventsField_FilOptAll.CheckedChanged -= eventHandler;
@@ -757,7 +757,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yL;
+                EventHandler eventHandler = FilOptTri_CheckedChanged;
                 if (withEventsField_FilOptTri != null)
                 {
                     withEventsField_FilOptTri.CheckedChanged -= eventHandler;
@@ -778,7 +778,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yU;
+                EventHandler eventHandler = FilOptVie_CheckedChanged;
                 if (withEventsField_FilOptVie != null)
                 {
                     withEventsField_FilOptVie.CheckedChanged -= eventHandler;
@@ -861,7 +861,7 @@ namespace EvviZo
             {
                 // This radio button reacts to Click rather than CheckedChanged. Code that sets
                 // Checked does not run its handler.
-                EventHandler eventHandler = yJ;
+                EventHandler eventHandler = CableFilOut_Click;
                 if (withEventsField_CableFilOut != null)
                 {
                     withEventsField_CableFilOut.Click -= eventHandler;
@@ -882,7 +882,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = y1;
+                EventHandler eventHandler = BCableFilter_Click;
                 if (withEventsField_BCableFilter != null)
                 {
                     withEventsField_BCableFilter.Click -= eventHandler;
@@ -939,7 +939,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yR;
+                EventHandler eventHandler = SickNameHiSearch_Click;
                 if (withEventsField_SickNameHiSearch != null)
                 {
                     withEventsField_SickNameHiSearch.Click -= eventHandler;
@@ -986,7 +986,7 @@ namespace EvviZo
             {
                 // SelectedIndexChanging is raised before the docking tab moves to the new page, so
                 // its handler runs while the old page is still selected.
-                C1.Win.C1Command.SelectedIndexChangingEventHandler selectedIndexChangingEventHandler = wq;
+                C1.Win.C1Command.SelectedIndexChangingEventHandler selectedIndexChangingEventHandler = C1DockingTab1_SelectedIndexChanging;
                 if (withEventsField_C1DockingTab1 != null)
                 {
                     withEventsField_C1DockingTab1.SelectedIndexChanging -= selectedIndexChangingEventHandler;
@@ -1079,7 +1079,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yY;
+                EventHandler eventHandler = BLastDayCheck_Click;
                 if (withEventsField_BLastDayCheck != null)
                 {
                     withEventsField_BLastDayCheck.Click -= eventHandler;
@@ -1184,7 +1184,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = yn;
+                EventHandler eventHandler = BSetSickName_Click;
                 if (withEventsField_BSetSickName != null)
                 {
                     withEventsField_BSetSickName.Click -= eventHandler;
@@ -1243,8 +1243,8 @@ namespace EvviZo
             {
                 // The Paint handler runs on every repaint of the button, not once. It must not do
                 // slow work or change state that would trigger another repaint.
-                PaintEventHandler paintEventHandler = __nd4735e3a265e16eee03f5971;
-                EventHandler eventHandler = nat;
+                PaintEventHandler paintEventHandler = buttonProjectDate_Paint;
+                EventHandler eventHandler = buttonProjectDate_Click;
                 if (withEventsField_buttonProjectDate != null)
                 {
                     withEventsField_buttonProjectDate.Paint -= paintEventHandler;
@@ -1280,7 +1280,7 @@ namespace EvviZo
             set
             {
                 // PreviewKeyDown lets the form see keys before the browser control consumes them.
-                PreviewKeyDownEventHandler previewKeyDownEventHandler = F;
+                PreviewKeyDownEventHandler previewKeyDownEventHandler = WebBrowser1_PreviewKeyDown;
                 // DocumentCompleted can be raised more than once for one navigation when the page
                 // contains frames. Its handler should not assume it runs once.
                 WebBrowserDocumentCompletedEventHandler webBrowserDocumentCompletedEventHandler = WebBrowser1_DocumentCompleted;
@@ -1318,7 +1318,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler eventHandler = nbb;
+                EventHandler eventHandler = BLastDayCheckClear_Click;
                 if (withEventsField_BLastDayCheckClear != null)
                 {
                     withEventsField_BLastDayCheckClear.Click -= eventHandler;

@@ -211,7 +211,7 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormConsultHistory karte = OpenKarte();
 			DialogKyokenAddEdit dialog = (DialogKyokenAddEdit)Activator.CreateInstance(typeof(DialogKyokenAddEdit), Reflect.Any, null, new object[] { 7, "2027/02/10" }, null);
-			dialog.FormClosing += (FormClosingEventHandler)Delegate.CreateDelegate(typeof(FormClosingEventHandler), karte, "W");
+			dialog.FormClosing += (FormClosingEventHandler)Delegate.CreateDelegate(typeof(FormClosingEventHandler), karte, "KyokenAddEdit_FormClosing");
 			List<Exception> stops = Reflect.ShowDialogWorked(dialog, () => ((Button)Reflect.Get(dialog, "btn_cancel")).PerformClick(), out List<Form> seen);
 
 			Assert.Empty(stops);
