@@ -28,7 +28,7 @@ namespace EvviZo
 
             // バックアップ
             bool flg = EnsureConsultHistory(p_target);
-            // K must succeed before the dialog opens, so an edit is never started without the
+            // EnsureConsultHistory must succeed before the dialog opens, so an edit is never started without the
             // prior state saved.
             if (!flg)
             {
@@ -37,7 +37,7 @@ namespace EvviZo
 
             // フィラリアデータ取得
             DialogFilariaAddEdit frm1 = new DialogFilariaAddEdit(CurrentKarte, p_target, false);
-            // Q runs when the dialog starts closing, reloading the visit's filaria rows into FilariaTable
+            // FilariaAddEdit_FormClosing runs when the dialog starts closing, reloading the visit's filaria rows into FilariaTable
             // before control returns here.
             frm1.FormClosing += new FormClosingEventHandler(FilariaAddEdit_FormClosing);
             frm1.ShowDialog(this);
@@ -100,7 +100,7 @@ namespace EvviZo
 
                 // 去勢・避妊データ取得
                 DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(CurrentKarte.w, p_target);
-                // W reloads the neutering rows into KyokenTable as the dialog closes.
+                // KyokenAddEdit_FormClosing reloads the neutering rows into KyokenTable as the dialog closes.
                 frm2.FormClosing += new FormClosingEventHandler(KyokenAddEdit_FormClosing);
                 frm2.ShowDialog(this);
                 // exb is the dialog's flag that something was saved; only then is the target
@@ -243,7 +243,7 @@ namespace EvviZo
                 }
 
                 // サムネイル作成
-                Image thumbnail = ((Bitmap)image0).GetThumbnailImage(thWidth, thHeight, wrj, IntPtr.Zero);
+                Image thumbnail = ((Bitmap)image0).GetThumbnailImage(thWidth, thHeight, NeverAbortThumbnail, IntPtr.Zero);
                 try
                 {
 

@@ -1000,7 +1000,7 @@ namespace EvviZo
 			e.Width = checked((int)Math.Round((double)(84f * MDIParentStart.APPSIZE)));
 		}
 
-		private bool Q(string targetDate)
+		private bool ConsultHistoryExists(string targetDate)
 		{
 			bool result = false;
 			try

@@ -481,7 +481,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			// The first argument picks the exam type, 0 here and 1 in we, and the dialog uses it
+			// The first argument picks the exam type, 0 here and 1 in OpenBenExamCertificateSetting, and the dialog uses it
 			// with the same examId.
 			DialogPrintSettingCertiNyoBen dialogPrintSettingCertiNyoBen = new DialogPrintSettingCertiNyoBen(0, examId);
 			dialogPrintSettingCertiNyoBen.ShowDialog(this);
@@ -742,7 +742,7 @@ namespace EvviZo
 		/// separator throws. Blocks are appended in a fixed order: first, second and third groups,
 		/// then the single exam.
 		/// </summary>
-		private string nak(List<string> keys)
+		private string BuildPreventionHtml(List<string> keys)
 		{
 			string template = "";
 			if (keys.Count == 0)
@@ -842,15 +842,15 @@ namespace EvviZo
 			itemTemplate = CleanTemplate(itemTemplate);
 			if (firstIds.Count > 0)
 			{
-				body.Append(this.a(firstIds, itemTemplate));
+				body.Append(this.BuildVaccineBlocks(firstIds, itemTemplate));
 			}
 			if (secondIds.Count > 0)
 			{
-				body.Append(this.wq(secondIds, itemTemplate));
+				body.Append(this.BuildFilariaBlocks(secondIds, itemTemplate));
 			}
 			if (thirdIds.Count > 0)
 			{
-				body.Append(nak(thirdIds, itemTemplate));
+				body.Append(BuildNomiBlocks(thirdIds, itemTemplate));
 			}
 			if (singleId != -1)
 			{
@@ -863,13 +863,13 @@ namespace EvviZo
 		/// <summary>
 		/// Concatenates one block per id in list order. An empty list gives "".
 		/// </summary>
-		private string a(List<int> ids, string template)
+		private string BuildVaccineBlocks(List<int> ids, string template)
 		{
 			StringBuilder builder = new StringBuilder();
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				builder.Append(this.wuu(examId, template));
+				builder.Append(this.BuildVaccineBlock(examId, template));
 			}
 			return builder.ToString();
 		}

@@ -470,7 +470,7 @@ namespace EvviZo
 				AttachmentList.Clear();
 				if (Operators.CompareString(_convSwStr, "", false) != 0)
 				{
-					AttachmentList.AddRange(wup(_convSwStr));
+					AttachmentList.AddRange(GetAttachmentsOfKind(_convSwStr));
 					DispThumbnails(AttachmentList);
 				}
 			}

@@ -1487,12 +1487,7 @@ namespace EvviZo
 		private static extern IntPtr SendMessage(HandleRef hWnd, int msg, IntPtr wParam, IntPtr lParam);
 
 		// Image.GetThumbnailImageAbort callbacks: thumbnails are never cancelled.
-		private bool wrj()
-		{
-			return false;
-		}
-
-		private bool wpk()
+		private bool NeverAbortThumbnail()
 		{
 			return false;
 		}

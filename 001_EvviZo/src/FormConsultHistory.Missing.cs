@@ -31,7 +31,7 @@ namespace EvviZo
 			}
 		}
 
-		// l
+		// AddKyoken
 		private bool HasKyokenOn(string p0)
 		{
 			return HasConsultItemOn((string)global::g.kk.anpq(), p0);
@@ -49,7 +49,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
 		}
 
-		// a
+		// PrintBloodCertificate
 		private void __nef2d127de37b942baad06145(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.__nef2d127de37b942baad06145");
@@ -111,13 +111,13 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// a
+		// PrintBloodCertificate
 		private C1.C1Report.C1Report MakeBloodCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.MakeBloodCertificate");
 		}
 
-		// a, wq, nak: the urine or stool certificate
+		// PrintBenCertificate, PrintNyoCertificate, PrintNyoBenCertificate: the urine or stool certificate
 		// is printed with the printer, paper, orientation and colour its print setting chose, centred
 		// by the setting's margins (two copies when the duplicate is checked)
 		private void PrintCertificate(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
@@ -167,7 +167,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.SaveBloodExamEdit");
 		}
 
-		// nak
+		// MoveToImageFolder
 		private int GetNextImageId(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.GetNextImageId");
@@ -185,7 +185,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// a, wq: the blood exam's report goes to the print
+		// PrintBloodCertificate, PrintBloodHistoryCertificate: the blood exam's report goes to the print
 		// setting's preview when it asked for one (m_isPreview), else to its printer
 		private void PrintCertificate(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
 		{
@@ -235,13 +235,13 @@ namespace EvviZo
 			}
 		}
 
-		// a, wq
+		// MakeBenCertificate, MakeNyoCertificate
 		private void a(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// a
+		// PrintBloodCertificate
 		private C1.C1Report.C1Report MakeBloodCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
 		{
 			throw new NotSupportedException("FormConsultHistory.MakeBloodCertificate");
@@ -497,7 +497,7 @@ namespace EvviZo
 			RefreshConsultDay();
 		}
 
-		// Y, NekoExamAdd_FormClosing
+		// AddNekoExam, NekoExamAdd_FormClosing
 		private bool HasNekoExamOn(string p0)
 		{
 			return HasConsultItemOn((string)global::g.kk.anqj(), p0);
@@ -550,7 +550,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.getImageDataFromByte");
 		}
 
-		// wq
+		// PrintBloodHistoryCertificate
 		private C1.C1Report.C1Report MakeBloodHistoryCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.MakeBloodHistoryCertificate");
@@ -604,7 +604,7 @@ namespace EvviZo
 			return HasNomiOn(p0);
 		}
 
-		// Z, I, Y, n
+		// AddBloodExam, AddFilaExam, AddNekoExam, AddNyoExam
 		private bool EnsureConsultHistory(string p0)
 		{
 			try
@@ -682,16 +682,16 @@ namespace EvviZo
 			HandleSoapLink(p0, p1);
 		}
 
-		// a
+		// ShowThumbnail
 		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
 
-		// nak
-		private string nak(System.Collections.Generic.List<int> p0, string p1)
+		// BuildPreventionHtml
+		private string BuildNomiBlocks(System.Collections.Generic.List<int> p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.nak");
+			throw new NotSupportedException("FormConsultHistory.BuildNomiBlocks");
 		}
 
 		// OnResize1
@@ -861,7 +861,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.upDateSpecCommand");
 		}
 
-		// I, FilariaExamAdd_FormClosing
+		// AddFilaExam, FilariaExamAdd_FormClosing
 		private bool HasFilaExamOn(string p0)
 		{
 			return HasConsultItemOn((string)global::g.kk.anqn(), p0);
@@ -898,7 +898,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			// The pet's filaria exams are read again (x), then the certificate opens for the exam.
+			// The pet's filaria exams are read again (LoadFilaExamTable), then the certificate opens for the exam.
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
@@ -938,7 +938,7 @@ namespace EvviZo
 			}
 		}
 
-		// vaccineCertificateSettingToolStripMenuItem2, exportConsultCertificateKyoken: the pet's rabies records are read again (W), as the vaccines'
+		// vaccineCertificateSettingToolStripMenuItem2, exportConsultCertificateKyoken: the pet's rabies records are read again (LoadKyokenTable), as the vaccines'
 		// are (LoadVaccineHistory)
 		private void willShowKyotuData()
 		{
@@ -1017,13 +1017,13 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.BuildVitalUpdateSql");
 		}
 
-		// a
+		// ShowThumbnail
 		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// a
+		// MakeBenCertificate
 		private C1.C1Report.C1Report wq(string p0, System.Data.DataRow p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
@@ -1035,13 +1035,13 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// nak
-		private string wq(System.Collections.Generic.List<int> p0, string p1)
+		// BuildPreventionHtml
+		private string BuildFilariaBlocks(System.Collections.Generic.List<int> p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.wq");
+			throw new NotSupportedException("FormConsultHistory.BuildFilariaBlocks");
 		}
 
-		// EditFilaExam: the pet's filaria exams are read again (x)
+		// EditFilaExam: the pet's filaria exams are read again (LoadFilaExamTable)
 		private void ReloadFilaExamTable()
 		{
 			ReadKarteTable(LoadFilaExamTable);
@@ -1053,7 +1053,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wqg");
 		}
 
-		// OpenNekoExamCertificateSetting, EditNekoExam: the pet's cat exams are read again (c)
+		// OpenNekoExamCertificateSetting, EditNekoExam: the pet's cat exams are read again (LoadNekoExamTable)
 		private void ReloadNekoExamTable()
 		{
 			ReadKarteTable(LoadNekoExamTable);
@@ -1062,17 +1062,17 @@ namespace EvviZo
 		// DialogConsultComment_FormClosing, FilariaExamAdd_FormClosing, NekoExamAdd_FormClosing
 		private void RefreshConsultDay()
 		{
-			// The day shown is read again, as the exam entries do after a save (F).
+			// The day shown is read again, as the exam entries do after a save (ShowConsultDay).
 			ShowConsultDay(GetShownConsultDate());
 		}
 
-		// EditNyoExam: the pet's urine exams are read again (gq)
+		// EditNyoExam: the pet's urine exams are read again (LoadNyoExamTable)
 		private void ReloadNyoExamTable()
 		{
 			ReadKarteTable(LoadNyoExamTable);
 		}
 
-		// EditBenExam: the pet's stool exams are read again (F)
+		// EditBenExam: the pet's stool exams are read again (LoadBenExamTable)
 		private void ReloadBenExamTable()
 		{
 			ReadKarteTable(LoadBenExamTable);
@@ -1171,16 +1171,16 @@ namespace EvviZo
 			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => BuildBloodExamSql(p0, historyId));
 		}
 
-		// p
-		private System.Collections.Generic.IEnumerable<object> wup(string p0)
+		// ShowAttachmentsOfKind
+		private System.Collections.Generic.IEnumerable<object> GetAttachmentsOfKind(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wup");
+			throw new NotSupportedException("FormConsultHistory.GetAttachmentsOfKind");
 		}
 
-		// a
-		private string wuu(int p0, string p1)
+		// BuildVaccineBlocks
+		private string BuildVaccineBlock(int p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.wuu");
+			throw new NotSupportedException("FormConsultHistory.BuildVaccineBlock");
 		}
 
 		// AddFilaria, frm_item_fila_FormClosed, frm_selectday_fi_FormClosed
@@ -1189,7 +1189,7 @@ namespace EvviZo
 			return HasConsultItemOn((string)global::g.kk.anpv(), p0);
 		}
 
-		// i
+		// AddNomi
 		private bool HasNomiOn(string p0)
 		{
 			return HasConsultItemOn((string)global::g.kk.anpt(), p0);
@@ -1207,7 +1207,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wvk");
 		}
 
-		// nak
+		// BuildPreventionHtml
 		private string wvn(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvn");
@@ -1219,7 +1219,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wvx");
 		}
 
-		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
+		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as EnsureConsultHistory does
 		private int GetHistoryId(string p0)
 		{
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))

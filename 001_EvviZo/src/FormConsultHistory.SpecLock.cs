@@ -54,7 +54,7 @@ namespace EvviZo
                     width2 = (int)Math.Round(height2 / ratio);
                 }
 
-                Bitmap tmp_img = (Bitmap)((Bitmap)src).GetThumbnailImage(width2, height2, new Image.GetThumbnailImageAbort(wpk), new IntPtr()); //サムネイルを作成
+                Bitmap tmp_img = (Bitmap)((Bitmap)src).GetThumbnailImage(width2, height2, new Image.GetThumbnailImageAbort(NeverAbortThumbnail), new IntPtr()); //サムネイルを作成
                 if (tmp_img.Width < width || tmp_img.Height < height)
                 {
                     //画像が小さい場合の処理

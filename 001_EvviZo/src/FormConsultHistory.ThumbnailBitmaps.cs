@@ -190,7 +190,7 @@ namespace EvviZo
 							System.Drawing.Graphics graphics = System.Drawing.Graphics.FromImage(canvas);
 							try
 							{
-								System.Drawing.Image thumbnail = source.GetThumbnailImage(width, height, new System.Drawing.Image.GetThumbnailImageAbort(this.wrj), System.IntPtr.Zero);
+								System.Drawing.Image thumbnail = source.GetThumbnailImage(width, height, new System.Drawing.Image.GetThumbnailImageAbort(this.NeverAbortThumbnail), System.IntPtr.Zero);
 								try
 								{
 									int left = checked((int)Math.Round((double)(this.ThumbnailWidth - width) / 2.0));
