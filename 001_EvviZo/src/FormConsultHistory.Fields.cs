@@ -59,8 +59,8 @@ namespace EvviZo
 		private string NyoExamKind;
 		private string BenExamKind;
 		private System.Data.DataTable FilaExamTable;
-		private System.Windows.Forms.Timer mzw;
-		private System.Windows.Forms.Timer mzx;
+		private System.Windows.Forms.Timer TitleItemLastTimer;
+		private System.Windows.Forms.Timer TitleItemNextTimer;
 		private w.OverlayItem Overlay;
 		private System.Data.DataTable InquiryTable;
 		private System.Data.DataTable BasicInfoTable;

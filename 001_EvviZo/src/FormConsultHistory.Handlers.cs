@@ -411,12 +411,12 @@ namespace EvviZo
 		private void PictureDibTitleItemLastTimerTick(object sender, EventArgs e)
 		{
 			// While the button is held the daily karte moves up one step a tick.
-			mzw = ScrollDailyKarte(mzw, -20);
+			TitleItemLastTimer = ScrollDailyKarte(TitleItemLastTimer, -20);
 		}
 
 		private void PictureDibTitleItemNextTimerTick(object sender, EventArgs e)
 		{
-			mzx = ScrollDailyKarte(mzx, 20);
+			TitleItemNextTimer = ScrollDailyKarte(TitleItemNextTimer, 20);
 		}
 
 		private void buttonProjectDate_Paint(object sender, PaintEventArgs e)

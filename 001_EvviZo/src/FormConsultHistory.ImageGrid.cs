@@ -567,11 +567,11 @@ namespace EvviZo
         private void PictureDibTitleItemLast_Mouse(object sender, EventArgs e) {
 			// Only one repeat timer is made while the button is held; each 20 ms tick moves the
 			// view one more step.
-			if ((mzw == null)) {
-				mzw = (new Timer());
-				mzw.Interval = 20;
-				mzw.Tick += PictureDibTitleItemLastTimerTick;
-				mzw.Start();
+			if ((TitleItemLastTimer == null)) {
+				TitleItemLastTimer = (new Timer());
+				TitleItemLastTimer.Interval = 20;
+				TitleItemLastTimer.Tick += PictureDibTitleItemLastTimerTick;
+				TitleItemLastTimer.Start();
 			}
 		}
 
@@ -601,11 +601,11 @@ namespace EvviZo
         /// 「テール」段落移動
         /// </summary>
         private void PictureDibTitleItemNext_Mouse(object sender, EventArgs e) {
-			if ((mzx == null)) {
-				mzx = (new Timer());
-				mzx.Interval = 20;
-				mzx.Tick += PictureDibTitleItemNextTimerTick;
-				mzx.Start();
+			if ((TitleItemNextTimer == null)) {
+				TitleItemNextTimer = (new Timer());
+				TitleItemNextTimer.Interval = 20;
+				TitleItemNextTimer.Tick += PictureDibTitleItemNextTimerTick;
+				TitleItemNextTimer.Start();
 			}
 		}
 
