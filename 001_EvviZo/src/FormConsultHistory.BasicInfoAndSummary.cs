@@ -13,7 +13,7 @@ namespace EvviZo
 		/// Opens the basic-information dialog only after the licence check and a concurrency check
 		/// pass. Any failed check shows a message, reloads the screen through wtk and stops.
 		/// </summary>
-		private void yY(object NotUsed, EventArgs e)
+		private void BLastDayCheck_Click(object NotUsed, EventArgs e)
 		{
 			// The licence check comes first so that no database work is done without a valid
 			// licence.
@@ -24,14 +24,14 @@ namespace EvviZo
 			// カルテ
 			System.Data.DataRow dr = null;
 			// 篩にかけられたデータがなければ初期登録
-			if (myh.Rows.Count == 0)
+			if (BasicInfoTable.Rows.Count == 0)
 			{
 				// No row is loaded on screen, so count the records stored for this patient. A
 				// count above zero means another user has registered one since this screen loaded.
 				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scDelete.Open();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.Z + kk.ypz() + mta.w + kk.yqa(), scDelete))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.Z + kk.ypz() + CurrentKarte.w + kk.yqa(), scDelete))
 					{
 						if (Conversions.ToInteger(cmd.ExecuteScalar()) > 0)
 						{
@@ -54,12 +54,12 @@ namespace EvviZo
 			{
 				// Optimistic lock: the loaded row's update timestamp is compared with the current
 				// value in the database.
-				dr = myh.Rows[0];
+				dr = BasicInfoTable.Rows[0];
 				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scExclusive.Open();
 					var dt = new System.Data.DataTable();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxj() + global::w.ac.Z + kk.ypz() + mta.w + kk.yqa(), scExclusive))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxj() + global::w.ac.Z + kk.ypz() + CurrentKarte.w + kk.yqa(), scExclusive))
 					{
 						dt.Load(cmd.ExecuteReader());
 					}
@@ -84,7 +84,7 @@ namespace EvviZo
 					}
 				}
 			}
-			var f = new DialogEkarteBasicInfo(mta.w, dr);
+			var f = new DialogEkarteBasicInfo(CurrentKarte.w, dr);
 			// Reload only when the dialog saved (OK), so the screen reflects the change.
 			if (f.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
 			{
@@ -97,19 +97,19 @@ namespace EvviZo
 		/// Same flow as the basic-information handler, applied to the inquiry table and its
 		/// timestamp column.
 		/// </summary>
-		private void yn(object NotUsed, EventArgs e)
+		private void BSetSickName_Click(object NotUsed, EventArgs e)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			System.Data.DataRow dr = null;
-			if (myi.Rows.Count == 0)
+			if (InquiryTable.Rows.Count == 0)
 			{
 				using (var scDelete = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scDelete.Open();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.I + kk.ypz() + mta.w + kk.yqa(), scDelete))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.yxz() + global::w.ac.I + kk.ypz() + CurrentKarte.w + kk.yqa(), scDelete))
 					{
 						if (Conversions.ToInteger(cmd.ExecuteScalar()) > 0)
 						{
@@ -128,12 +128,12 @@ namespace EvviZo
 			{
 				// The row held on screen is the one passed to the dialog, and its timestamp is the
 				// value compared below.
-				dr = myi.Rows[0];
+				dr = InquiryTable.Rows[0];
 				using (var scExclusive = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 				{
 					scExclusive.Open();
 					var dt = new System.Data.DataTable();
-					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxc() + global::w.ac.I + kk.ypz() + mta.w + kk.yqa(), scExclusive))
+					using (var cmd = new System.Data.SqlClient.SqlCommand(kk.anxc() + global::w.ac.I + kk.ypz() + CurrentKarte.w + kk.yqa(), scExclusive))
 					{
 						dt.Load(cmd.ExecuteReader());
 					}
@@ -156,7 +156,7 @@ namespace EvviZo
 					}
 				}
 			}
-			var f = new DialogEkarteInquiry(mta.w, dr);
+			var f = new DialogEkarteInquiry(CurrentKarte.w, dr);
 			if (f.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
 			{
 				this.wtk();
@@ -175,17 +175,17 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// Loads the template row into mzl. On failure a message is shown and mzl stays an empty
+		/// Loads the template row into TemplateTable. On failure a message is shown and TemplateTable stays an empty
 		/// table, so readers of it return their defaults.
 		/// </summary>
-		private void wtn()
+		private void LoadTemplateTable()
 		{
 			try
 			{
-				mzl = new System.Data.DataTable();
+				TemplateTable = new System.Data.DataTable();
 				using (var da = new System.Data.SqlClient.SqlDataAdapter(kk.ypv() + global::w.ac.wG + kk.yqa(), global::w.ac.ConnectionString2))
 				{
-					da.Fill(mzl);
+					da.Fill(TemplateTable);
 				}
 			}
 			catch (Exception ex)
@@ -205,7 +205,7 @@ namespace EvviZo
 			string result = "";
 			try
 			{
-				result = Conversions.ToString(mzl.Rows[0][(string)kk.anwq()]);
+				result = Conversions.ToString(TemplateTable.Rows[0][(string)kk.anwq()]);
 			}
 			catch (Exception ex)
 			{
@@ -221,7 +221,7 @@ namespace EvviZo
 			string result = "";
 			try
 			{
-				result = Conversions.ToString(mzl.Rows[0][(string)kk.anwp()]);
+				result = Conversions.ToString(TemplateTable.Rows[0][(string)kk.anwp()]);
 			}
 			catch (Exception ex)
 			{
@@ -234,15 +234,15 @@ namespace EvviZo
 
 		/// <summary>
 		/// Builds the chart text for record a. When b is true, each section is included only if its
-		/// mzp flag is set. When b is false, every section is included. Sections that return "" are
+		/// HistoryFilterShown flag is set. When b is false, every section is included. Sections that return "" are
 		/// skipped.
 		/// </summary>
-		private string wq(int a, bool b)
+		private string BuildConsultHtml(int a, bool b)
 		{
 			var ret = new System.Text.StringBuilder();
-			// Output order is fixed: mzp[0], [1], [5], [6], [3], [4], then [2], which is not index
+			// Output order is fixed: HistoryFilterShown[0], [1], [5], [6], [3], [4], then [2], which is not index
 			// order.
-			if (!b || this.mzp[0])
+			if (!b || this.HistoryFilterShown[0])
 			{
 				string s = this.RenderSingleConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -250,7 +250,7 @@ namespace EvviZo
 					ret.Append(s);
 				}
 			}
-			if (!b || this.mzp[1])
+			if (!b || this.HistoryFilterShown[1])
 			{
 				string s = this.RenderSummaryConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -298,15 +298,15 @@ namespace EvviZo
 						// separator. An empty string yields an empty list.
 						consultProcedureList.AddRange(Strings.Split(consultProcedures, (string)kk.ypl(), -1, CompareMethod.Binary));
 					}
-					if (!b || this.mzp[5])
+					if (!b || this.HistoryFilterShown[5])
 					{
-						string s = this.a(consultProcedureList, consultMemo, a, b);
+						string s = this.BuildActionMemoHtml(consultProcedureList, consultMemo, a, b);
 						if (Operators.CompareString(s, "", false) != 0)
 						{
 							ret.Append(s);
 						}
 					}
-					if (!b || this.mzp[6])
+					if (!b || this.HistoryFilterShown[6])
 					{
 						string s = this.BuildSteroidHtml(consultProcedureList, a, b);
 						if (Operators.CompareString(s, "", false) != 0)
@@ -316,7 +316,7 @@ namespace EvviZo
 					}
 				}
 			}
-			if (!b || this.mzp[3])
+			if (!b || this.HistoryFilterShown[3])
 			{
 				string s = this.RenderDetailConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -324,7 +324,7 @@ namespace EvviZo
 					ret.Append(s);
 				}
 			}
-			if (!b || this.mzp[4])
+			if (!b || this.HistoryFilterShown[4])
 			{
 				string s = this.RenderAttachmentConsult(a, b);
 				if (Operators.CompareString(s, "", false) != 0)
@@ -347,7 +347,7 @@ namespace EvviZo
 					{
 						consultProcedureList.AddRange(Strings.Split(consultProcedures, (string)kk.ypl(), -1, CompareMethod.Binary));
 					}
-					if (!b || this.mzp[2])
+					if (!b || this.HistoryFilterShown[2])
 					{
 						string s = this.RenderNoteConsult(a, b);
 						if (Operators.CompareString(s, "", false) != 0)
@@ -365,7 +365,7 @@ namespace EvviZo
 		/// character after acil. It then collapses repeated xuu and aahw into ypq. The while loops
 		/// repeat the replacement because a single pass can leave new adjacent pairs.
 		/// </summary>
-		private string wvf(string s0)
+		private string CleanTemplate(string s0)
 		{
 			string s = s0;
 			while (s.IndexOf((string)kk.acik()) > -1)
@@ -390,7 +390,7 @@ namespace EvviZo
 		/// For each of the four headings found, inserts a fragment built from a field, s and b
 		/// right after the last ansu marker that comes before the heading.
 		/// </summary>
-		private void wq(ref string info, string s, int b)
+		private void TagHeadingLinks(ref string info, string s, int b)
 		{
 			int head01 = info.IndexOf((string)kk.abtx());
 			// A heading that is absent, or at index 0, is left unchanged.
@@ -399,25 +399,25 @@ namespace EvviZo
 				int head01_start = info.LastIndexOf((string)kk.ansu(), head01) + ((string)kk.ansu()).Length;
 				// Each insert shifts later text, which is why each following heading is searched
 				// again in the updated string.
-				info = info.Insert(head01_start, kk.anwl() + this.mxi + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head01_start, kk.anwl() + this.CertificateLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 			int head02 = info.IndexOf((string)kk.abtz());
 			if (head02 > 0)
 			{
 				int head02_start = info.LastIndexOf((string)kk.ansu(), head02) + ((string)kk.ansu()).Length;
-				info = info.Insert(head02_start, kk.anwl() + this.mxk + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head02_start, kk.anwl() + this.LabelLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 			int head03 = info.IndexOf((string)kk.abub());
 			if (head03 > 0)
 			{
 				int head03_start = info.LastIndexOf((string)kk.ansu(), head03) + ((string)kk.ansu()).Length;
-				info = info.Insert(head03_start, kk.anwl() + this.mxj + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head03_start, kk.anwl() + this.EditLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 			int head04 = info.IndexOf((string)kk.abud());
 			if (head04 > 0)
 			{
 				int head04_start = info.LastIndexOf((string)kk.ansu(), head04) + ((string)kk.ansu()).Length;
-				info = info.Insert(head04_start, kk.anwl() + this.mxl + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
+				info = info.Insert(head04_start, kk.anwl() + this.DeleteLink + kk.aazi() + s + kk.aazi() + Conversions.ToString(b) + kk.xua());
 			}
 		}
 
@@ -425,7 +425,7 @@ namespace EvviZo
 		/// Removes each of the four heading blocks, from the preceding anrz marker through the
 		/// following ansa marker.
 		/// </summary>
-		private void a(ref string info)
+		private void RemoveHeadingBlocks(ref string info)
 		{
 			int head01 = info.IndexOf((string)kk.abtx());
 			if (head01 > 0)
@@ -462,7 +462,7 @@ namespace EvviZo
 		/// Removes the block around s, from the preceding ansu marker through the following ansv
 		/// marker. Identical copies elsewhere are removed as well.
 		/// </summary>
-		private void a(ref string info, string s)
+		private void RemoveBlock(ref string info, string s)
 		{
 			int head = info.IndexOf(s);
 			if (head > 0)
@@ -477,7 +477,7 @@ namespace EvviZo
 		/// Unlike the overload above, this cuts only the single span found at or after start, using
 		/// the caller's own tags.
 		/// </summary>
-		private void a(ref string info, string s, int start, string foreTag, string afterTag)
+		private void RemoveBlock(ref string info, string s, int start, string foreTag, string afterTag)
 		{
 			int head = info.IndexOf(s, start);
 			if (head > 0)
@@ -492,7 +492,7 @@ namespace EvviZo
 		/// <summary>
 		/// Fills the basic-information template with the patient's values. A null row yields "".
 		/// </summary>
-		private string gq(System.Data.DataRow dr)
+		private string BuildBasicInfoHtml(System.Data.DataRow dr)
 		{
 			// 基本情報
 			if (dr is null)
@@ -505,7 +505,7 @@ namespace EvviZo
 				string ekarteBody = "";
 				try
 				{
-					ekarteBody = Conversions.ToString(this.mzl.Rows[0][(string)kk.anwb()]);
+					ekarteBody = Conversions.ToString(this.TemplateTable.Rows[0][(string)kk.anwb()]);
 				}
 				catch (Exception ex)
 				{
@@ -515,7 +515,7 @@ namespace EvviZo
 				}
 				// Markers are stripped before the placeholders are filled, so values containing
 				// marker text are not affected.
-				ekarteBody = wvf(ekarteBody);
+				ekarteBody = CleanTemplate(ekarteBody);
 				ekarteBody = ekarteBody.Replace((string)kk.xtt(), "");
 				ekarteBody = ekarteBody.Replace((string)kk.abtp(), "");
 				// 患者属性情報で置き換え
@@ -592,7 +592,7 @@ namespace EvviZo
 		/// Builds the action memo section from the procedure entries and the consultation memo
 		/// rows. Returns "" when neither has content.
 		/// </summary>
-		private string a(List<string> consultProcedureList, System.Data.DataTable consultMemo, int sn, bool print)
+		private string BuildActionMemoHtml(List<string> consultProcedureList, System.Data.DataTable consultMemo, int sn, bool print)
 		{
 			if (consultProcedureList.Count == 0 && consultMemo.Rows.Count == 0)
 			{
@@ -644,7 +644,7 @@ namespace EvviZo
 				string actionMemo = "";
 				try
 				{
-					actionMemo = Conversions.ToString(this.mzl.Rows[0][(string)kk.anvx()]);
+					actionMemo = Conversions.ToString(this.TemplateTable.Rows[0][(string)kk.anvx()]);
 				}
 				catch (Exception ex)
 				{
@@ -652,7 +652,7 @@ namespace EvviZo
 					Exception ex2 = ex;
 					ProjectData.ClearProjectError();
 				}
-				actionMemo = wvf(actionMemo);
+				actionMemo = CleanTemplate(actionMemo);
 				// The anvy placeholder becomes a tag built from mzi and the record number sn.
 				actionMemo = actionMemo.Replace((string)kk.anvy(), kk.ansp() + this.mzi + kk.aazi() + Conversions.ToString(sn) + kk.anvz());
 				var memo = new System.Text.StringBuilder();

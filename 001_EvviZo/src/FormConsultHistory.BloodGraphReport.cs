@@ -8,7 +8,7 @@ namespace EvviZo
 {
 	public partial class FormConsultHistory : global::System.Windows.Forms.Form
 	{
-		private void nak(object value, double limit, int left, int top, bool grayed)
+		private void DrawSmallLowerLimitBar(object value, double limit, int left, int top, bool grayed)
 		{
 			var lowColor = global::System.Drawing.Color.FromArgb(byte.Parse("220"), byte.Parse("220"), byte.Parse("255"));
 			var highColor = global::System.Drawing.Color.FromArgb(byte.Parse("255"), byte.Parse("192"), byte.Parse("192"));
@@ -39,7 +39,7 @@ namespace EvviZo
 				startTemp = 0d;
 			}
 			start = startTemp;
-			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((limit - start) * mst / span));
+			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((limit - start) * SmallBarWidth / span));
 			if (limit != 0d)
 			{
 				endTemp = baseValue + span / 4d;
@@ -54,11 +54,11 @@ namespace EvviZo
 				var section = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 				field = new global::C1.C1Report.Field();
 
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left, top, lowWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left, top, lowWidth, SmallBarHeight);
 				field.BackColor = lowColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, mst - lowWidth - highWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, SmallBarWidth - lowWidth - highWidth, SmallBarHeight);
 				field.BackColor = global::System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -82,14 +82,14 @@ namespace EvviZo
 
 						number = Conversions.ToDouble(text);
 						markSize = new global::System.Drawing.Size(100, 100);
-						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
+						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * SmallBarWidth / span));
 						if (markLeft <= left)
 						{
 							markLeft = System.Convert.ToInt32(Math.Round(left - markSize.Width / 2d));
 						}
-						else if (markLeft >= left + mst)
+						else if (markLeft >= left + SmallBarWidth)
 						{
-							markLeft = System.Convert.ToInt32(Math.Round(left + mst - markSize.Width / 2d));
+							markLeft = System.Convert.ToInt32(Math.Round(left + SmallBarWidth - markSize.Width / 2d));
 						}
 						else
 						{
@@ -108,7 +108,7 @@ namespace EvviZo
 			}
 		}
 
-		private void x(object value, double limit, int left, int top, bool grayed)
+		private void DrawSmallUpperLimitBar(object value, double limit, int left, int top, bool grayed)
 		{
 			var lowColor = global::System.Drawing.Color.FromArgb(byte.Parse("220"), byte.Parse("220"), byte.Parse("255"));
 			var highColor = global::System.Drawing.Color.FromArgb(byte.Parse("255"), byte.Parse("192"), byte.Parse("192"));
@@ -139,7 +139,7 @@ namespace EvviZo
 				startTemp = 0d;
 			}
 			start = startTemp;
-			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((baseValue - start) * mst / span));
+			lowWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((baseValue - start) * SmallBarWidth / span));
 			if (baseValue != 0d)
 			{
 				endTemp = limit + span / 4d;
@@ -149,17 +149,17 @@ namespace EvviZo
 				endTemp = limit + span / 3d;
 			}
 			end = endTemp;
-			highWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((end - limit) * mst / span));
+			highWidth = span == 0d ? 0 : System.Convert.ToInt32(Math.Round((end - limit) * SmallBarWidth / span));
 			{
 				var section = C1Report1.Sections[global::C1.C1Report.SectionTypeEnum.Detail];
 
 				field = new global::C1.C1Report.Field();
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, mst - lowWidth - highWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + lowWidth, top, SmallBarWidth - lowWidth - highWidth, SmallBarHeight);
 				field.BackColor = global::System.Drawing.Color.White;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
 
-				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + mst - highWidth, top, highWidth, msu);
+				field = section.Fields.Add((string)global::g.kk.aorj(), "", left + SmallBarWidth - highWidth, top, highWidth, SmallBarHeight);
 				field.BackColor = highColor;
 				field.BorderStyle = global::C1.C1Report.BorderStyleEnum.Solid;
 				field.SetZOrder(true);
@@ -183,14 +183,14 @@ namespace EvviZo
 
 						number = Conversions.ToDouble(text);
 						markSize = new global::System.Drawing.Size(100, 100);
-						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * mst / span));
+						markLeft = span == 0d ? left : System.Convert.ToInt32(Math.Round(left + (number - start) * SmallBarWidth / span));
 						if (markLeft <= left)
 						{
 							markLeft = System.Convert.ToInt32(Math.Round(left - markSize.Width / 2d));
 						}
-						else if (markLeft >= left + mst)
+						else if (markLeft >= left + SmallBarWidth)
 						{
-							markLeft = System.Convert.ToInt32(Math.Round(left + mst - markSize.Width / 2d));
+							markLeft = System.Convert.ToInt32(Math.Round(left + SmallBarWidth - markSize.Width / 2d));
 						}
 						else
 						{
@@ -240,7 +240,7 @@ namespace EvviZo
 			label.BackColor = global::System.Drawing.Color.Transparent;
 			label.SetZOrder(true);
 			int lineCount;
-			lineCount = System.Convert.ToInt32(Math.Round((double)height / (double)mwx));
+			lineCount = System.Convert.ToInt32(Math.Round((double)height / (double)LineHeight));
 			if (Operators.CompareString(title, (string)global::g.kk.aojx(), false) == 0)
 			{
 				if (lineCount > 7)
@@ -381,7 +381,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private void y8(object sender, global::System.EventArgs e)
+		private void HistoryButton4_Click(object sender, global::System.EventArgs e)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -391,7 +391,7 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 		}
 
-		private void wx(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		private void HistoryDropDownButton2_MouseClick(object sender, global::System.Windows.Forms.MouseEventArgs e)
 		{
 			var button = (DropDownButton)sender;
 			if (e.X >= button.Width - button.LinePosX)
@@ -408,20 +408,20 @@ namespace EvviZo
 
 				var items = new DropDownItems(location, button.Width + 30, keys.ToArray(), captions.ToArray());
 
-				items.FormClosed += __n6b86b273ff34fce19d6b804e;
+				items.FormClosed += OutputItems_FormClosed;
 				items.Show();
 			}
 			else
 			{
-				o();
+				OutputFcrKarte();
 			}
 		}
 
-		private void yG(object sender, global::System.EventArgs e)
+		private void HistoryDropDownButton2_Click(object sender, global::System.EventArgs e)
 		{
 		}
 
-		private void t(object sender, global::System.Windows.Forms.FormClosedEventArgs e)
+		private void ConsultDaySelector_FormClosed(object sender, global::System.Windows.Forms.FormClosedEventArgs e)
 		{
 			var form = (FormSelectConsultDay)sender;
 			var isOk = form.is_ok;
@@ -431,11 +431,11 @@ namespace EvviZo
 
 			if (isOk)
 			{
-				o(selectedDay);
+				OutputFcrKarte(selectedDay);
 			}
 		}
 
-		private void o(string consultDay = null)
+		private void OutputFcrKarte(string consultDay = null)
 		{
 			string FOLDER_PATH_FCR_OUTPUT = global::w.ClinicSettings.GetFcrEKarteOutputPath();
 
@@ -446,7 +446,7 @@ namespace EvviZo
 				return;
 			}
 
-			var time = mta.aao;
+			var time = CurrentKarte.aao;
 			if (!global::w.ClinicSettings.xiq())
 			{
 				int hNum, mNum;
@@ -496,18 +496,18 @@ namespace EvviZo
 			}
 		}
 
-		private void yH(object sender, global::System.EventArgs e)
+		private void HistoryButton10_Click(object sender, global::System.EventArgs e)
 		{
-			var dialog = new DialogSysCoordVFile(mta.aao, mta.c, wqv());
+			var dialog = new DialogSysCoordVFile(CurrentKarte.aao, CurrentKarte.c, GetShownConsultDate());
 			dialog.ShowDialog(this);
 		}
 
-		private void wc(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		private void ShowGridContextMenu(object sender, global::System.Windows.Forms.MouseEventArgs e)
 		{
 			var grid = (global::C1.Win.C1FlexGrid.C1FlexGrid)sender;
 			if (e.Button == global::System.Windows.Forms.MouseButtons.Right && grid.MouseRow >= grid.Rows.Fixed)
 			{
-				mwz = grid;
+				ContextMenuGrid = grid;
 
 				if (grid.Rows.Fixed == grid.Rows.Count - 1)
 				{
@@ -536,7 +536,7 @@ namespace EvviZo
 			}
 		}
 
-		private bool wuo(string key)
+		private bool HasConsultOn(string key)
 		{
 			var exists = false;
 			try
@@ -545,7 +545,7 @@ namespace EvviZo
 				{
 					connection.Open();
 
-					var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_CONSULT_HISTORY, global::g.kk.ypz(), Conversions.ToString(mta.w), global::g.kk.amzw(), (key ?? "").Replace("'", "''"), global::g.kk.aapp() };
+					var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_CONSULT_HISTORY, global::g.kk.ypz(), Conversions.ToString(CurrentKarte.w), global::g.kk.amzw(), (key ?? "").Replace("'", "''"), global::g.kk.aapp() };
 					var command = new global::System.Data.SqlClient.SqlCommand(string.Concat(SQL), connection);
 					exists = Conversions.ToInteger(command.ExecuteScalar()) > 0;
 				}
@@ -557,7 +557,7 @@ namespace EvviZo
 			return exists;
 		}
 
-		private bool G(int id)
+		private bool ConsultHistoryExists(int id)
 		{
 			var exists = false;
 			try
@@ -584,7 +584,7 @@ namespace EvviZo
 			var exists = false;
 			using (var connection = new global::System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
-				var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_VACCINE, global::g.kk.ypz(), Conversions.ToString(mta.w), global::g.kk.anee(), (key ?? "").Replace("'", "''"), global::g.kk.aoqb(), Conversions.ToString(number), global::g.kk.yqa() };
+				var SQL = new[] { global::g.kk.yxz(), global::w.ac.TBL_VACCINE, global::g.kk.ypz(), Conversions.ToString(CurrentKarte.w), global::g.kk.anee(), (key ?? "").Replace("'", "''"), global::g.kk.aoqb(), Conversions.ToString(number), global::g.kk.yqa() };
 				var command = new global::System.Data.SqlClient.SqlCommand(string.Concat(SQL), connection);
 
 				try
@@ -604,7 +604,7 @@ namespace EvviZo
 			return exists;
 		}
 
-		private bool wq(string expected, int id)
+		private bool IsVaccineUnchanged(string expected, int id)
 		{
 			var matches = false;
 			{

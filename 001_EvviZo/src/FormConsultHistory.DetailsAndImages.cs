@@ -16,19 +16,19 @@ namespace EvviZo
     public partial class FormConsultHistory : System.Windows.Forms.Form
     {
         // フィラリアの詳細クリックイベント
-        private void __n4b227777d4dd1fc61c6f884f(string p_target)
+        private void AddFilaria(string p_target)
         {
-            // The confirmation is asked only when wuv reports true for this target; answering
+            // The confirmation is asked only when HasFilariaOn reports true for this target; answering
             // anything but Yes leaves without backing up or opening the dialog.
-            if (wuv(p_target) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+            if (HasFilariaOn(p_target) && MessageBox.Show((string)g.kk.anmw(), (string)g.kk.anmx(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
             {
                 // 何もしない
                 return;
             }
 
             // バックアップ
-            bool flg = K(p_target);
-            // K must succeed before the dialog opens, so an edit is never started without the
+            bool flg = EnsureConsultHistory(p_target);
+            // EnsureConsultHistory must succeed before the dialog opens, so an edit is never started without the
             // prior state saved.
             if (!flg)
             {
@@ -36,93 +36,93 @@ namespace EvviZo
             }
 
             // フィラリアデータ取得
-            DialogFilariaAddEdit frm1 = new DialogFilariaAddEdit(mta, p_target, false);
-            // Q runs when the dialog starts closing, reloading the visit's filaria rows into muu
+            DialogFilariaAddEdit frm1 = new DialogFilariaAddEdit(CurrentKarte, p_target, false);
+            // FilariaAddEdit_FormClosing runs when the dialog starts closing, reloading the visit's filaria rows into FilariaTable
             // before control returns here.
-            frm1.FormClosing += new FormClosingEventHandler(Q);
+            frm1.FormClosing += new FormClosingEventHandler(FilariaAddEdit_FormClosing);
             frm1.ShowDialog(this);
             // The list for this target is refreshed only when the dialog reports a registration; a
             // cancelled dialog leaves it as it was.
             if (frm1.m_is_registered)
             {
-                F(mta.w, p_target);
+                ShowConsultDay(CurrentKarte.w, p_target);
             }
         }
 
         // ノミの詳細クリックイベント
-        private void i(string p_target)
+        private void AddNomi(string p_target)
         {
-            // Same gate as the filaria path: the prompt appears only when wuw is true, and
+            // Same gate as the filaria path: the prompt appears only when HasNomiOn is true, and
             // declining it stops before the backup.
-            if (wuw(p_target) && MessageBox.Show((string)g.kk.anmu(), (string)g.kk.anmv(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
+            if (HasNomiOn(p_target) && MessageBox.Show((string)g.kk.anmu(), (string)g.kk.anmv(), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) != DialogResult.Yes)
             {
                 // 何もしない
                 return;
             }
 
             // バックアップ
-            bool flg = K(p_target);
+            bool flg = EnsureConsultHistory(p_target);
             if (!flg)
             {
                 return;
             }
 
             // ノミデータ取得
-            DialogNomiAddEdit frm1 = new DialogNomiAddEdit(mta, p_target, false);
-            // The closing handler reloads the flea rows into mva for the current visit.
-            frm1.FormClosing += new FormClosingEventHandler(__n7902699be42c8a8e46fbbb45);
+            DialogNomiAddEdit frm1 = new DialogNomiAddEdit(CurrentKarte, p_target, false);
+            // The closing handler reloads the flea rows into NomiTable for the current visit.
+            frm1.FormClosing += new FormClosingEventHandler(NomiAddEdit_FormClosing);
             frm1.ShowDialog(this);
             if (frm1.is_registered)
             {
-                F(mta.w, p_target);
+                ShowConsultDay(CurrentKarte.w, p_target);
             }
         }
 
         // 去勢・避妊の詳細クリックイベント
-        private void l(string p_target)
+        private void AddKyoken(string p_target)
         {
             // When this check is true no dialog is opened at all; the user is informed and the
             // target is simply reloaded.
-            if (__n2c624232cdd221771294dfbb(p_target))
+            if (HasKyokenOn(p_target))
             {
                 System.Windows.Forms.MessageBox.Show((string)g.kk.anms(), (string)g.kk.anmt(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information);
                 // 再取得
-                F(mta.w, p_target);
+                ShowConsultDay(CurrentKarte.w, p_target);
             }
             else
             {
                 // バックアップ
-                bool flg = K(p_target);
+                bool flg = EnsureConsultHistory(p_target);
                 if (!flg)
                 {
                     return;
                 }
 
                 // 去勢・避妊データ取得
-                DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(mta.w, p_target);
-                // W reloads the neutering rows into mvc as the dialog closes.
-                frm2.FormClosing += new FormClosingEventHandler(W);
+                DialogKyokenAddEdit frm2 = new DialogKyokenAddEdit(CurrentKarte.w, p_target);
+                // KyokenAddEdit_FormClosing reloads the neutering rows into KyokenTable as the dialog closes.
+                frm2.FormClosing += new FormClosingEventHandler(KyokenAddEdit_FormClosing);
                 frm2.ShowDialog(this);
                 // exb is the dialog's flag that something was saved; only then is the target
                 // reloaded.
                 if (frm2.exb)
                 {
-                    F(mta.w, p_target);
+                    ShowConsultDay(CurrentKarte.w, p_target);
                 }
             }
         }
 
         // 該当来院のワクチンデータ取得
-        private void b(SqlCommand sqlCommand_0)
+        private void LoadVaccineTable(SqlCommand sqlCommand_0)
         {
             try
             {
-                // The visit id is spliced into the SQL text, so mta.w must hold the current visit
+                // The visit id is spliced into the SQL text, so CurrentKarte.w must hold the current visit
                 // before this runs.
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.anmp() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmq() + Conversions.ToString(mta.w) + g.kk.anmr();
-                // Load merges the reader's rows into mup; rows already in the table stay unless it
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_VACCINE + g.kk.anmp() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmq() + Conversions.ToString(CurrentKarte.w) + g.kk.anmr();
+                // Load merges the reader's rows into VaccineTable; rows already in the table stay unless it
                 // was cleared beforehand.
-                mup.Load(sqlCommand_0.ExecuteReader());
+                VaccineTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -135,12 +135,12 @@ namespace EvviZo
         }
 
         // 該当来院のフィラリアデータ取得
-        private void Q(SqlCommand sqlCommand_0)
+        private void LoadFilariaTable(SqlCommand sqlCommand_0)
         {
             try
             {
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_FILARIA + g.kk.anmm() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmn() + Conversions.ToString(mta.w) + g.kk.anmo();
-                muu.Load(sqlCommand_0.ExecuteReader());
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_FILARIA + g.kk.anmm() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmn() + Conversions.ToString(CurrentKarte.w) + g.kk.anmo();
+                FilariaTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -151,12 +151,12 @@ namespace EvviZo
         }
 
         // 該当来院のノミデータ取得
-        private void __n7902699be42c8a8e46fbbb45(SqlCommand sqlCommand_0)
+        private void LoadNomiTable(SqlCommand sqlCommand_0)
         {
             try
             {
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_NOMI + g.kk.anmj() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmk() + Conversions.ToString(mta.w) + g.kk.anml();
-                mva.Load(sqlCommand_0.ExecuteReader());
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_NOMI + g.kk.anmj() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmk() + Conversions.ToString(CurrentKarte.w) + g.kk.anml();
+                NomiTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -167,12 +167,12 @@ namespace EvviZo
         }
 
         // 該当来院の去勢・避妊データ取得
-        private void W(SqlCommand sqlCommand_0)
+        private void LoadKyokenTable(SqlCommand sqlCommand_0)
         {
             try
             {
-                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_KYOKEN + g.kk.anmg() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmh() + Conversions.ToString(mta.w) + g.kk.anmi();
-                mvc.Load(sqlCommand_0.ExecuteReader());
+                sqlCommand_0.CommandText = g.kk.ypv() + w.ac.TBL_KYOKEN + g.kk.anmg() + w.ac.TBL_CONSULT_HISTORY + g.kk.anmh() + Conversions.ToString(CurrentKarte.w) + g.kk.anmi();
+                KyokenTable.Load(sqlCommand_0.ExecuteReader());
             }
             catch (Exception ex)
             {
@@ -183,7 +183,7 @@ namespace EvviZo
         }
 
         // 電子カルテ人体図挿入ダイアログ
-        private bool a(int val1, int val2, string val3)
+        private bool AddSchema(int val1, int val2, string val3)
         {
             bool result = false;
             
@@ -200,7 +200,7 @@ namespace EvviZo
         }
 
         // サムネイル作成
-        private byte[] a(DataRow dsrow, int thumbwidth, int thumbheight)
+        private byte[] MakeThumbnail(DataRow dsrow, int thumbwidth, int thumbheight)
         {
             byte[] b = null;
             Image image0;
@@ -208,7 +208,7 @@ namespace EvviZo
             {
                 // Any failure from here on, including a null image, ends in the catch below and
                 // yields a null result.
-                image0 = this.a(dsrow);
+                image0 = this.MakeAnnotatedImage(dsrow);
 
                 //比率を取得 
                 double ratio = (double)image0.Height / image0.Width;
@@ -243,7 +243,7 @@ namespace EvviZo
                 }
 
                 // サムネイル作成
-                Image thumbnail = ((Bitmap)image0).GetThumbnailImage(thWidth, thHeight, wrj, IntPtr.Zero);
+                Image thumbnail = ((Bitmap)image0).GetThumbnailImage(thWidth, thHeight, NeverAbortThumbnail, IntPtr.Zero);
                 try
                 {
 
@@ -310,7 +310,7 @@ namespace EvviZo
         }
 
         // アノテも含めて画像作成
-        private Image a(DataRow val1)
+        private Image MakeAnnotatedImage(DataRow val1)
         {
             // 一時ファイルパス
             string tempfilepath = Path.GetTempPath() + g.kk.anhc();
@@ -469,7 +469,7 @@ namespace EvviZo
         }
 
         // データ格納 HISTORY_ID抽出してそれを使って格納する
-        private void x(SqlCommand sqlCommand_0, List<int> val2)
+        private void LoadTreatTable(SqlCommand sqlCommand_0, List<int> val2)
         {
             // 来院履歴が無い場合、処理しない
             if (val2.Count == 0)
@@ -500,14 +500,14 @@ namespace EvviZo
 
                 // Clone copies only the schema; rows are then imported in the sort order given by
                 // ahbi.
-                myp = dt_trn.Clone();
+                TreatTable = dt_trn.Clone();
 
                 // 処理中の更新されているかもしれない分を来院番号に合致させて抽出 
                 DataRow[] drs_trn1 = dt_trn.Select(null, (string)g.kk.ahbi());
                 for (int i = 0; i < drs_trn1.Length; i++)
                 {
                     DataRow dr = drs_trn1[i];
-                    myp.ImportRow(dr);
+                    TreatTable.ImportRow(dr);
                 }
 
             }
@@ -524,11 +524,11 @@ namespace EvviZo
         {
             // CompareString with false compares case-sensitively; a target matching neither value
             // does nothing.
-            if (Operators.CompareString(p_target, mxj, false) == 0)
+            if (Operators.CompareString(p_target, EditLink, false) == 0)
             {
                 __n66e23d5fd298f615e9c790ab(p_row);
             }
-            else if (Operators.CompareString(p_target, mxl, false) == 0)
+            else if (Operators.CompareString(p_target, DeleteLink, false) == 0)
             {
                 __n46962826b2e1c7df519fc55d(p_row);
             }
@@ -545,7 +545,7 @@ namespace EvviZo
         }
 
         // EkarteDataAnnotation格納 HISTORY_ID抽出してそれを使って格納する
-        private void c(SqlCommand sqlCommand_0, List<int> val2)
+        private void LoadAnnotationTable(SqlCommand sqlCommand_0, List<int> val2)
         {
             // 来院履歴が無い場合、処理しない
             if (val2.Count == 0)
@@ -570,14 +570,14 @@ namespace EvviZo
                 DataTable dt_trn = new DataTable();
                 dt_trn.Load(sqlCommand_0.ExecuteReader());
 
-                myn = dt_trn.Clone();
+                AnnotationTable = dt_trn.Clone();
 
                 // 処理中の更新されているかもしれない分を来院番号に合致させて抽出 
                 DataRow[] drs_trn1 = dt_trn.Select(null, (string)g.kk.ahbi());
                 for (int i = 0; i < drs_trn1.Length; i++)
                 {
                     DataRow dr = drs_trn1[i];
-                    myn.ImportRow(dr);
+                    AnnotationTable.ImportRow(dr);
                 }
 
             }
@@ -592,13 +592,13 @@ namespace EvviZo
         // フォーマット指定で開く
         private void S(string p_target, int p_row)
         {
-            if (Operators.CompareString(p_target, mxj, false) == 0)
+            if (Operators.CompareString(p_target, EditLink, false) == 0)
             {
                 __n8c1f1046219ddd216a023f79(p_row);
             }
-            else if (Operators.CompareString(p_target, mxi, false) == 0)
+            else if (Operators.CompareString(p_target, CertificateLink, false) == 0)
             {
-                nao(p_row);
+                OpenAnnotationPrintSetting(p_row);
             }
         }
 
@@ -608,7 +608,7 @@ namespace EvviZo
         }
 
         // 印刷設定を開く
-        private void nao(int p_row)
+        private void OpenAnnotationPrintSetting(int p_row)
         {
             // The print settings open only with a valid license; the flag passed asks the check to
             // report to the user.
@@ -618,24 +618,24 @@ namespace EvviZo
             }
 
             // データテーブルから取得
-            DataRow[] drs = myn.Select(g.kk.anlv() + Conversions.ToString(p_row));
+            DataRow[] drs = AnnotationTable.Select(g.kk.anlv() + Conversions.ToString(p_row));
             // When no row matches p_row the method does nothing.
             if (drs.Length > 0)
             {
                 int profileid = Conversions.ToInteger(drs[0][(string)g.kk.ahax()]);
 
-                DataRow[] rowimage = myn.Select(g.kk.amzx() + Conversions.ToString(profileid));
+                DataRow[] rowimage = AnnotationTable.Select(g.kk.amzx() + Conversions.ToString(profileid));
 
                 string printEkartekind = "";
-                if (myl.Select(g.kk.amzx() + Conversions.ToString(profileid)).Length > 0)
+                if (SoapTable.Select(g.kk.amzx() + Conversions.ToString(profileid)).Length > 0)
                 {
-                    // The print kind stays empty when myl has no row for this profile.
-                    printEkartekind = Conversions.ToString(myl.Select(g.kk.amzx() + Conversions.ToString(profileid))[0][(string)g.kk.anlw()]);
+                    // The print kind stays empty when SoapTable has no row for this profile.
+                    printEkartekind = Conversions.ToString(SoapTable.Select(g.kk.amzx() + Conversions.ToString(profileid))[0][(string)g.kk.anlw()]);
                 }
 
                 // パス取得
                 string selectdirectory = wrn();
-                FormPrintSettingEkarte frm = new FormPrintSettingEkarte(msz, mta, rowimage, printEkartekind, selectdirectory);
+                FormPrintSettingEkarte frm = new FormPrintSettingEkarte(CurrentCustomer, CurrentKarte, rowimage, printEkartekind, selectdirectory);
                 if (frm.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
                 {
                 }
@@ -643,7 +643,7 @@ namespace EvviZo
         }
 
         // 一時ファイルをImageImageフォルダにMoveして、ファイル名を返す
-        private string nak(int val1, string val2, string val3)
+        private string MoveToImageFolder(int val1, string val2, string val3)
         {
             string result = "";
 
@@ -655,7 +655,7 @@ namespace EvviZo
                 {
                     // An id of -1 means a new entry; the next id is taken from the open history
                     // form.
-                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.a(mta.w, val2);
+                    val1 = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormConsultHistory.GetNextImageId(CurrentKarte.w, val2);
                 }
 
                 // 同じ来院の場合を想定して既存があるか確認する
@@ -700,7 +700,7 @@ namespace EvviZo
                         sql.Append(g.kk.anlg());
                         sql.Append(g.kk.anlh());
                         sql.Append(g.kk.zfh());
-                        sql.Append(mta.w);
+                        sql.Append(CurrentKarte.w);
                         sql.Append(g.kk.ypo() + Conversions.ToString(val1));
                         // Single quotes are doubled because these values are embedded as SQL
                         // string literals.
@@ -744,7 +744,7 @@ namespace EvviZo
         }
 
         // 左矢印を描画するイベント
-        private void X(object sender, PaintEventArgs e)
+        private void LeftArrowButton_Paint(object sender, PaintEventArgs e)
         {
             Button myButton = (Button)sender;
             // The triangle sits inside a 5-pixel margin; the left arrow is shifted 2 pixels
@@ -772,7 +772,7 @@ namespace EvviZo
         }
 
         // 右矢印を描画するイベント
-        private void N(object sender, PaintEventArgs e)
+        private void RightArrowButton_Paint(object sender, PaintEventArgs e)
         {
             Button myButton = (Button)sender;
             int margin = 5;

@@ -11,11 +11,11 @@ namespace EvviZo
 			bool flag = !global::w.EtcFunction.CheckLicense(true);
 			if (!flag)
 			{
-				frm_vital_edit = new EvviZo.DialogVitalAddEdit(mtc);
+				frm_vital_edit = new EvviZo.DialogVitalAddEdit(VitalData);
 				bool flag2 = frm_vital_edit.ShowDialog() == DialogVitalAddEdit.Result.Edited;
 				if (flag2)
 				{
-					mtc = frm_vital_edit.ds_vtl;
+					VitalData = frm_vital_edit.ds_vtl;
 					System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
@@ -23,7 +23,7 @@ namespace EvviZo
 						System.Data.SqlClient.SqlCommand cmd = cn.CreateCommand();
 						try
 						{
-							cmd.CommandText = Consult_History_Update_Sentence(mtc);
+							cmd.CommandText = Consult_History_Update_Sentence(VitalData);
 							cmd.ExecuteNonQuery();
 						}
 						catch (System.Exception ex)
@@ -42,8 +42,8 @@ namespace EvviZo
 					{
 						if (cn != null) ((System.IDisposable) cn).Dispose();
 					}
-					this.a(mtc);
-					wsh();
+					this.DispThumbnails(VitalData);
+					RefreshConsultDay();
 				}
 			}
 		}
@@ -63,9 +63,9 @@ namespace EvviZo
 			stringBuilder.Append(Conversions.ToString(kk.amza()));
 			stringBuilder.Append(Conversions.ToString(kk.amzb()));
 			stringBuilder.Append(Conversions.ToString(kk.zfh()));
-			stringBuilder.Append(mta.w);
+			stringBuilder.Append(CurrentKarte.w);
 			stringBuilder.Append(
-					string.Concat((string) kk.zfi(), mta.aao, (string) kk.ydw()));
+					string.Concat((string) kk.zfi(), CurrentKarte.aao, (string) kk.ydw()));
 			stringBuilder.Append(string.Concat((string) kk.zfi(), cl1.date,
 					(string) kk.ydw()));
 			stringBuilder.Append(Conversions.ToString(kk.ypo()));
@@ -151,7 +151,7 @@ namespace EvviZo
 				System.Data.SqlClient.SqlDataAdapter sqlDataAdapter =
 						new System.Data.SqlClient.SqlDataAdapter(
 								kk.anwm() + global::w.ac.TBL_CONSULT_HISTORY + kk.ypz()
-								+ Conversions.ToString(mta.w) + kk.amzw() + this_date + kk.ydw(),
+								+ Conversions.ToString(CurrentKarte.w) + kk.amzw() + this_date + kk.ydw(),
 								global::w.ac.ConnectionString1);
 				try
 				{
@@ -260,11 +260,11 @@ namespace EvviZo
 							false) == 0;
 					if (flag2)
 					{
-						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, dataRow, true);
+						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(CurrentKarte, dataRow, true);
 					}
 					else
 					{
-						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, dataRow,
+						frm_vac_edit = new EvviZo.DialogVaccineAddEdit(CurrentKarte, dataRow,
 								false);
 					}
 
@@ -284,7 +284,7 @@ namespace EvviZo
 			{
 				EvviZo.DialogFilariaAddEdit dialogFilariaAddEdit =
 						(EvviZo.DialogFilariaAddEdit) sender;
-				int num = this.a(dialogFilariaAddEdit);
+				int num = this.SaveFilariaEntry(dialogFilariaAddEdit);
 				bool flag = num != -1 && dialogFilariaAddEdit.dmz;
 				if (flag)
 				{
@@ -341,7 +341,7 @@ namespace EvviZo
 				if (flag)
 				{
 					System.Data.DataRow dataRow = dataTable.Rows[0];
-					frm_fila_edit = new EvviZo.DialogFilariaAddEdit(mta, dataRow, false);
+					frm_fila_edit = new EvviZo.DialogFilariaAddEdit(CurrentKarte, dataRow, false);
 					frm_fila_edit.ShowDialog(this);
 				}
 			}
@@ -376,7 +376,7 @@ namespace EvviZo
 			{
 				EvviZo.DialogNomiAddEdit dialogNomiAddEdit =
 						(EvviZo.DialogNomiAddEdit) sender;
-				this.a(dialogNomiAddEdit);
+				this.SaveNomiEntry(dialogNomiAddEdit);
 			}
 			catch (System.Exception ex)
 			{
@@ -423,10 +423,10 @@ namespace EvviZo
 					if (sqlDataAdapter != null) ((System.IDisposable) sqlDataAdapter).Dispose();
 				}
 				System.Data.DataRow dataRow = dataTable.Rows[0];
-				string fascd = wqv();
+				string fascd = GetShownConsultDate();
 				string @string = Conversions.ToString(dataRow[(string) kk.ajjb()]);
 				string string2 = Conversions.ToString(dataRow[(string) kk.abct()]);
-				frm_nomi_edit = new EvviZo.DialogNomiAddEdit(mta, dataRow, false);
+				frm_nomi_edit = new EvviZo.DialogNomiAddEdit(CurrentKarte, dataRow, false);
 				frm_nomi_edit.ShowDialog(this);
 			}
 			catch (System.Exception ex)
@@ -455,12 +455,12 @@ namespace EvviZo
 			{
 				EvviZo.DialogKyokenAddEdit dialogKyokenAddEdit =
 						(EvviZo.DialogKyokenAddEdit) sender;
-				int num = this.a(dialogKyokenAddEdit);
+				int num = this.SaveKyokenEntry(dialogKyokenAddEdit);
 				bool flag = num != -1 && dialogKyokenAddEdit.exx;
 				if (flag)
 				{
 					dialogKyokenAddEdit.Visible = false;
-					wA(num);
+					vaccineCertificateSettingToolStripMenuItem2(num);
 				}
 
 				global::w.EtcFunction.x((System.Windows.Forms.Form) dialogKyokenAddEdit);
@@ -511,7 +511,7 @@ namespace EvviZo
 					if (sqlDataAdapter != null) ((System.IDisposable) sqlDataAdapter).Dispose();
 				}
 				System.Data.DataRow dataRow = dataTable.Rows[0];
-				frm_kyoken_edit = new DialogKyokenAddEdit(mta, dataRow);
+				frm_kyoken_edit = new DialogKyokenAddEdit(CurrentKarte, dataRow);
 				frm_kyoken_edit.ShowDialog(this);
 			}
 			catch (System.Exception ex)
@@ -613,7 +613,7 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int num = Conversions.ToInteger(control.Tag);
-				wA(num);
+				vaccineCertificateSettingToolStripMenuItem2(num);
 			}
 		}
 
@@ -623,17 +623,17 @@ namespace EvviZo
 					(EvviZo.DialogFilariaExamAdd) sender;
 			if (dialogFilariaExamAdd.m_is_regist)
 			{
-				bool flag = v(dialogFilariaExamAdd.m_fila_exam_date);
+				bool flag = HasFilaExamOn(dialogFilariaExamAdd.m_fila_exam_date);
 				if (flag)
 				{
 					System.Windows.Forms.MessageBox.Show((string) kk.apkv(),
 							(string) kk.annx(), System.Windows.Forms.MessageBoxButtons.OK,
 							System.Windows.Forms.MessageBoxIcon.Asterisk);
-					wqk();
+					RefreshConsultDay();
 				}
 				else
 				{
-					int num = this.a(dialogFilariaExamAdd);
+					int num = this.SaveFilaExamEntry(dialogFilariaExamAdd);
 					bool flag2 = num != -1;
 					if (flag2)
 					{
@@ -641,7 +641,7 @@ namespace EvviZo
 						if (dpb)
 						{
 							dialogFilariaExamAdd.Visible = false;
-							wa(num);
+							OpenFilaExamCertificateSetting(num);
 						}
 
 						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogFilariaExamAdd);
@@ -657,7 +657,7 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int num = Conversions.ToInteger(control.Tag);
-				__n1df697c51d78b5ec8221f245(num);
+				OpenFilaExamEdit(num);
 			}
 		}
 
@@ -668,17 +668,17 @@ namespace EvviZo
 			bool is_registered = dialogNekoExamAdd.is_registered;
 			if (is_registered)
 			{
-				bool flag = G(dialogNekoExamAdd.neko_exam_date);
+				bool flag = HasNekoExamOn(dialogNekoExamAdd.neko_exam_date);
 				if (flag)
 				{
 					System.Windows.Forms.MessageBox.Show((string) kk.apkt(),
 							(string) kk.annv(), System.Windows.Forms.MessageBoxButtons.OK,
 							System.Windows.Forms.MessageBoxIcon.Asterisk);
-					wqk();
+					RefreshConsultDay();
 				}
 				else
 				{
-					int num = this.a(dialogNekoExamAdd);
+					int num = this.SaveNekoExamEntry(dialogNekoExamAdd);
 					bool flag2 = num != -1;
 					if (flag2)
 					{
@@ -686,7 +686,7 @@ namespace EvviZo
 						if (faf)
 						{
 							dialogNekoExamAdd.Visible = false;
-							wc(num);
+							OpenNekoExamCertificateSetting(num);
 						}
 
 						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNekoExamAdd);
@@ -711,7 +711,7 @@ namespace EvviZo
 					System.Data.DataTable dataTable = new System.Data.DataTable();
 					sqlDataAdapter.Fill(dataTable);
 					System.Data.DataRow dataRow = dataTable.Rows[0];
-					W(dataRow);
+					OpenNekoExamEdit(dataRow);
 				}
 				catch (System.Exception ex)
 				{
@@ -730,8 +730,8 @@ namespace EvviZo
 			{
 				System.Windows.Forms.Control control = (System.Windows.Forms.Control) _p0;
 				int kensa_id = Conversions.ToInteger(control.Tag);
-				string par_cd = wqv();
-				frm_kensa_addedit = new EvviZo.DialogKensaAddEdit(par_cd, mta,
+				string par_cd = GetShownConsultDate();
+				frm_kensa_addedit = new EvviZo.DialogKensaAddEdit(par_cd, CurrentKarte,
 						kensa_id);
 				frm_kensa_addedit.ShowDialog(this);
 				bool is_edited = frm_kensa_addedit.is_edited;
@@ -745,7 +745,7 @@ namespace EvviZo
 		public void frm_kensa_addedit_FormClosing(object sender,
 				System.Windows.Forms.FormClosingEventArgs e)
 		{
-			FormConsultHistory.ќ.OnKensaDialogClosing(this, sender, e);
+			FormConsultHistory.Accessors.OnKensaDialogClosing(this, sender, e);
 		}
 
 		private void NyoExamAddEdit_FormClosing(object sender, System.Windows.Forms.FormClosingEventArgs e)
@@ -755,7 +755,7 @@ namespace EvviZo
 			bool is_registered = dialogNyoExamAddEdit.is_registered;
 			if (is_registered)
 			{
-				int num = this.a(dialogNyoExamAddEdit);
+				int num = this.SaveNyoExamEntry(dialogNyoExamAddEdit);
 				bool flag = num != -1;
 				if (flag)
 				{
@@ -763,7 +763,7 @@ namespace EvviZo
 					if (fgt)
 					{
 						dialogNyoExamAddEdit.Visible = false;
-						wQ(num);
+						OpenNyoExamCertificateSetting(num);
 					}
 
 					global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNyoExamAddEdit);

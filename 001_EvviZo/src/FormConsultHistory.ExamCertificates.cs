@@ -17,7 +17,7 @@ namespace EvviZo
 		/// Returns ids in the order of the query's result rows, one per row. The first id gets no
 		/// separator, so the list has none at its start, for example "3" then ",7" gives "3,7".
 		/// </summary>
-		private List<int> wut(List<int> ids)
+		private List<int> OrderBloodExamIds(List<int> ids)
 		{
 			List<int> list = new List<int>();
 			StringBuilder query = new StringBuilder();
@@ -63,7 +63,7 @@ namespace EvviZo
 		/// Returns "" when no record exists. Otherwise a boolean column on the record chooses
 		/// between the two certificate layouts, c and x.
 		/// </summary>
-		private string wvj(int examId)
+		private string BuildFilaExamHtml(int examId)
 		{
 			string result = "";
 			try
@@ -90,11 +90,11 @@ namespace EvviZo
 					DataRow row = dataTable.Rows[0];
 					if (Conversions.ToBoolean(row[(string)g.kk.ackx()]))
 					{
-						result = c(examId, row);
+						result = BuildFilaExamValuesHtml(examId, row);
 					}
 					else
 					{
-						result = x(examId, row);
+						result = BuildFilaExamItemsHtml(examId, row);
 					}
 				}
 				finally
@@ -110,7 +110,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private string x(int examId, DataRow row)
+		private string BuildFilaExamItemsHtml(int examId, DataRow row)
 		{
 			string template = "";
 			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aoeg() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -128,7 +128,7 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			string items = "";
 			string remarks = "";
 			// Each checked flag adds one item name. The separator is used only when items is
@@ -168,11 +168,11 @@ namespace EvviZo
 			remarks = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.alzq()])) ? "" : Conversions.ToString(row[(string)g.kk.alzq()]));
 			template = template.Replace((string)g.kk.aoek(), items);
 			template = template.Replace((string)g.kk.aoel(), remarks);
-			this.a(ref template, this.mxp, examId);
+			this.InsertLinkTags(ref template, this.FilaExamKind, examId);
 			return template;
 		}
 
-		private string c(int examId, DataRow row)
+		private string BuildFilaExamValuesHtml(int examId, DataRow row)
 		{
 			string template = "";
 			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.aodz() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -190,7 +190,7 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			// Null columns become "", so the label prefix is still printed with nothing after it.
 			string firstValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.ackz()])) ? "" : Conversions.ToString(row[(string)g.kk.ackz()]));
 			string secondValue = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)g.kk.aclb()])) ? "" : Conversions.ToString(row[(string)g.kk.aclb()]));
@@ -199,7 +199,7 @@ namespace EvviZo
 			template = template.Replace((string)g.kk.aoeb(), (string)g.kk.aoec() + firstValue);
 			template = template.Replace((string)g.kk.anvq(), (string)g.kk.aoed() + secondValue);
 			template = template.Replace((string)g.kk.aoee(), (string)g.kk.aoef() + thirdValue);
-			this.a(ref template, this.mxp, examId);
+			this.InsertLinkTags(ref template, this.FilaExamKind, examId);
 			return template;
 		}
 
@@ -208,32 +208,32 @@ namespace EvviZo
 		/// fields. An action matching none of them does nothing. The other dispatchers in this file
 		/// follow the same rule.
 		/// </summary>
-		private void wva(string action, int examId)
+		private void DispatchFilaExamLink(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				wa(examId);
+				OpenFilaExamCertificateSetting(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				ww(examId);
+				PrintFilaExamLabel(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				w9(examId);
+				EditFilaExam(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wx(examId);
+				DeleteFilaExam(examId);
 			}
 		}
 
-		private void ww(int examId)
+		private void PrintFilaExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqn(), examId);
 		}
 
-		private void w9(int examId)
+		private void EditFilaExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -241,40 +241,40 @@ namespace EvviZo
 			}
 			string message = "";
 			// The record check runs only after the licence check passes. On failure the message
-			// comes back from a(...) and is shown, then wsh() runs and nothing is printed.
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
+			// comes back from CheckRequestState(...) and is shown, then RefreshConsultDay() runs and nothing is printed.
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqo(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			// wqd() runs before the exam id is passed on, so it is called only once the check
+			// ReloadFilaExamTable() runs before the exam id is passed on, so it is called only once the check
 			// above has passed.
-			wqd();
-			__n1df697c51d78b5ec8221f245(examId);
+			ReloadFilaExamTable();
+			OpenFilaExamEdit(examId);
 		}
 
-		private void wx(int examId)
+		private void DeleteFilaExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.FilaExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqm(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqn();
 			string kind = (string)g.kk.ahiq();
-			// The same title string is passed here and to wvk in ww, so both paths for this exam
+			// The same title string is passed here and to wvk in PrintFilaExamLabel, so both paths for this exam
 			// use one caption.
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
-		private string wvl(int examId)
+		private string BuildNekoExamHtml(int examId)
 		{
 			DataTable dataTable = new DataTable();
 			SqlDataAdapter adapter = new SqlDataAdapter((string)g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + (string)g.kk.anye() + Conversions.ToString(examId) + (string)g.kk.yqa(), global::w.ac.ConnectionString1);
@@ -313,7 +313,7 @@ namespace EvviZo
 						((IDisposable)templateAdapter).Dispose();
 					}
 				}
-				template = wvf(template);
+				template = CleanTemplate(template);
 				DataRow row = dataTable.Rows[0];
 				string firstValue = "";
 				string secondValue = "";
@@ -335,43 +335,43 @@ namespace EvviZo
 					template = template.Replace((string)g.kk.anvq(), (string)g.kk.anvr() + secondValue);
 				}
 				template = template.Replace((string)g.kk.anvs(), thirdValue);
-				this.a(ref template, this.mxq, examId);
+				this.InsertLinkTags(ref template, this.NekoExamKind, examId);
 				result = template;
 			}
 			return result;
 		}
 
-		private void wvd(string action, int examId)
+		private void DispatchNekoExamLink(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				wc(examId);
+				OpenNekoExamCertificateSetting(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				wg(examId);
+				PrintNekoExamLabel(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				wF(examId);
+				EditNekoExam(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wb(examId);
+				DeleteNekoExam(examId);
 			}
 		}
 
-		private void wc(int examId)
+		private void OpenNekoExamCertificateSetting(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
-			this.mvl = examId;
-			wqi();
-			// The lookup reads the cached table filled by wqi(), so wqi() must run first. The
+			this.NekoExamId = examId;
+			ReloadNekoExamTable();
+			// The lookup reads the cached table filled by ReloadNekoExamTable(), so ReloadNekoExamTable() must run first. The
 			// dialog opens only when a row matches the id.
-			DataRow[] rows = this.mvk.Select((string)g.kk.anql() + Conversions.ToString(this.mvl));
+			DataRow[] rows = this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(this.NekoExamId));
 			if (rows.Length > 0)
 			{
 				string printType = (Information.IsDBNull(RuntimeHelpers.GetObjectValue(rows[0][(string)g.kk.aher()])) ? "" : Conversions.ToString(rows[0][(string)g.kk.aher()]));
@@ -380,53 +380,53 @@ namespace EvviZo
 			}
 		}
 
-		private void wg(int examId)
+		private void PrintNekoExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqj(), examId);
 		}
 
-		private void wF(int examId)
+		private void EditNekoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqk(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			wqi();
-			// [0] throws if no row matches. This relies on the preceding a(...) check and wqi()
+			ReloadNekoExamTable();
+			// [0] throws if no row matches. This relies on the preceding CheckRequestState(...) check and ReloadNekoExamTable()
 			// reload having confirmed that the record exists.
-			this.W(this.mvk.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
+			this.OpenNekoExamEdit(this.NekoExamTable.Select((string)g.kk.anql() + Conversions.ToString(examId))[0]);
 		}
 
-		private void wb(int examId)
+		private void DeleteNekoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NekoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqi(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqj();
 			string kind = (string)g.kk.ahjr();
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
 		/// <summary>
 		/// The template is read once, and each id gets its own block in list order. An empty list
 		/// still queries the template and returns "".
 		/// </summary>
-		private string wq(List<int> ids)
+		private string BuildNyoExamsHtml(List<int> ids)
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
@@ -445,89 +445,89 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// mxr selects the first table branch in wq(int, string, string).
-				builder.Append(this.wq(examId, this.mxr, template));
+				// NyoExamKind selects the first table branch in BuildNyoBenExamHtml.
+				builder.Append(this.BuildNyoBenExamHtml(examId, this.NyoExamKind, template));
 			}
 			return builder.ToString();
 		}
 
-		private void wvg(string action, int examId)
+		private void DispatchNyoExamLink(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				wQ(examId);
+				OpenNyoExamCertificateSetting(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				w7(examId);
+				PrintNyoExamLabel(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				wW(examId);
+				EditNyoExam(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wh(examId);
+				DeleteNyoExam(examId);
 			}
 		}
 
-		private void wQ(int examId)
+		private void OpenNyoExamCertificateSetting(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
-			// The first argument picks the exam type, 0 here and 1 in we, and the dialog uses it
+			// The first argument picks the exam type, 0 here and 1 in OpenBenExamCertificateSetting, and the dialog uses it
 			// with the same examId.
 			DialogPrintSettingCertiNyoBen dialogPrintSettingCertiNyoBen = new DialogPrintSettingCertiNyoBen(0, examId);
 			dialogPrintSettingCertiNyoBen.ShowDialog(this);
 		}
 
-		private void w7(int examId)
+		private void PrintNyoExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqg(), examId);
 		}
 
-		private void wW(int examId)
+		private void EditNyoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqh(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			wqo();
-			T(examId);
+			ReloadNyoExamTable();
+			OpenNyoExamEdit(examId);
 		}
 
-		private void wh(int examId)
+		private void DeleteNyoExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.NyoExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqf(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqg();
 			string kind = (string)g.kk.amlz();
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
-		private string nak(List<int> ids)
+		private string BuildBenExamsHtml(List<int> ids)
 		{
 			StringBuilder builder = new StringBuilder();
 			string template = "";
@@ -546,37 +546,37 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				// mxs selects the second table branch in wq(int, string, string).
-				builder.Append(this.wq(examId, this.mxs, template));
+				// BenExamKind selects the second table branch in BuildNyoBenExamHtml.
+				builder.Append(this.BuildNyoBenExamHtml(examId, this.BenExamKind, template));
 			}
 			return builder.ToString();
 		}
 
-		private void wvi(string action, int examId)
+		private void DispatchBenExamLink(string action, int examId)
 		{
-			if (Operators.CompareString(action, this.mxi, false) == 0)
+			if (Operators.CompareString(action, this.CertificateLink, false) == 0)
 			{
-				we(examId);
+				OpenBenExamCertificateSetting(examId);
 			}
-			else if (Operators.CompareString(action, this.mxk, false) == 0)
+			else if (Operators.CompareString(action, this.LabelLink, false) == 0)
 			{
-				w8(examId);
+				PrintBenExamLabel(examId);
 			}
-			else if (Operators.CompareString(action, this.mxj, false) == 0)
+			else if (Operators.CompareString(action, this.EditLink, false) == 0)
 			{
-				wv(examId);
+				EditBenExam(examId);
 			}
-			else if (Operators.CompareString(action, this.mxl, false) == 0)
+			else if (Operators.CompareString(action, this.DeleteLink, false) == 0)
 			{
-				wG(examId);
+				DeleteBenExam(examId);
 			}
 		}
 
-		private void we(int examId)
+		private void OpenBenExamCertificateSetting(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -586,59 +586,59 @@ namespace EvviZo
 			dialogPrintSettingCertiNyoBen.ShowDialog(this);
 		}
 
-		private void w8(int examId)
+		private void PrintBenExamLabel(int examId)
 		{
 			wvk((string)g.kk.anqd(), examId);
 		}
 
-		private void wv(int examId)
+		private void EditBenExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqe(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
-			wqq();
-			this.O(examId);
+			ReloadBenExamTable();
+			this.OpenBenExamEdit(examId);
 		}
 
-		private void wG(int examId)
+		private void DeleteBenExam(int examId)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!this.a(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
+			if (!this.CheckRequestState(FormConsultHistory.ConsultTypeEnum.BenExam, examId, ref message))
 			{
 				MessageBox.Show(message, (string)g.kk.anqc(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			string title = (string)g.kk.anqd();
 			string kind = (string)g.kk.amlv();
-			this.wq(title, kind, examId);
+			this.exportMemoMainLogic(title, kind, examId);
 		}
 
 		/// <summary>
 		/// Fills one certificate block for a single exam from a shared template. The kind decides
-		/// which table is read and which title and judgement are used. A kind matching neither mxr
-		/// nor mxs reads no record and gets a fixed title and judgement. Strings are immutable, so
+		/// which table is read and which title and judgement are used. A kind matching neither NyoExamKind
+		/// nor BenExamKind reads no record and gets a fixed title and judgement. Strings are immutable, so
 		/// the caller's template is left unchanged and can be reused for every id.
 		/// </summary>
-		private string wq(int examId, string kind, string template)
+		private string BuildNyoBenExamHtml(int examId, string kind, string template)
 		{
 			DataTable dataTable = new DataTable();
 			string title = "";
 			string judgement = "";
 			string[] query;
-			if (Operators.CompareString(kind, this.mxr, false) == 0)
+			if (Operators.CompareString(kind, this.NyoExamKind, false) == 0)
 			{
 				title = (string)g.kk.amlz();
 				query = new string[5]
@@ -687,7 +687,7 @@ namespace EvviZo
 					judgement = "";
 				}
 			}
-			else if (Operators.CompareString(kind, this.mxs, false) == 0)
+			else if (Operators.CompareString(kind, this.BenExamKind, false) == 0)
 			{
 				title = (string)g.kk.amlv();
 				query = new string[5]
@@ -732,7 +732,7 @@ namespace EvviZo
 			}
 			template = template.Replace((string)g.kk.anva(), title);
 			template = template.Replace((string)g.kk.anvb(), judgement);
-			this.a(ref template, kind, examId);
+			this.InsertLinkTags(ref template, kind, examId);
 			return template;
 		}
 
@@ -742,7 +742,7 @@ namespace EvviZo
 		/// separator throws. Blocks are appended in a fixed order: first, second and third groups,
 		/// then the single exam.
 		/// </summary>
-		private string nak(List<string> keys)
+		private string BuildPreventionHtml(List<string> keys)
 		{
 			string template = "";
 			if (keys.Count == 0)
@@ -764,7 +764,7 @@ namespace EvviZo
 			// Lists of one id skip the reordering helper, because there is nothing to reorder.
 			if (firstIds.Count > 1)
 			{
-				firstIds = this.wvw(firstIds);
+				firstIds = this.getVvpCode(firstIds);
 			}
 			for (int i = 0; i < keys.Count; i++)
 			{
@@ -775,7 +775,7 @@ namespace EvviZo
 			}
 			if (secondIds.Count > 1)
 			{
-				secondIds = this.wvy(secondIds);
+				secondIds = this.getPhpCode(secondIds);
 			}
 			for (int i = 0; i < keys.Count; i++)
 			{
@@ -786,7 +786,7 @@ namespace EvviZo
 			}
 			if (thirdIds.Count > 1)
 			{
-				thirdIds = this.x(thirdIds);
+				thirdIds = this.getPinCode(thirdIds);
 			}
 			for (int i = 0; i < keys.Count; i++)
 			{
@@ -819,7 +819,7 @@ namespace EvviZo
 					((IDisposable)adapter).Dispose();
 				}
 			}
-			template = wvf(template);
+			template = CleanTemplate(template);
 			StringBuilder body = new StringBuilder();
 			string itemTemplate = "";
 			SqlDataAdapter itemAdapter = new SqlDataAdapter((string)g.kk.aodx() + global::w.ac.wG + (string)g.kk.yqa(), global::w.ac.ConnectionString2);
@@ -839,18 +839,18 @@ namespace EvviZo
 			// The outer template and the per-item template are loaded separately. Every group
 			// fills the item template, and the joined result replaces one placeholder in the outer
 			// template.
-			itemTemplate = wvf(itemTemplate);
+			itemTemplate = CleanTemplate(itemTemplate);
 			if (firstIds.Count > 0)
 			{
-				body.Append(this.a(firstIds, itemTemplate));
+				body.Append(this.BuildVaccineBlocks(firstIds, itemTemplate));
 			}
 			if (secondIds.Count > 0)
 			{
-				body.Append(this.wq(secondIds, itemTemplate));
+				body.Append(this.BuildFilariaBlocks(secondIds, itemTemplate));
 			}
 			if (thirdIds.Count > 0)
 			{
-				body.Append(nak(thirdIds, itemTemplate));
+				body.Append(BuildNomiBlocks(thirdIds, itemTemplate));
 			}
 			if (singleId != -1)
 			{
@@ -863,13 +863,13 @@ namespace EvviZo
 		/// <summary>
 		/// Concatenates one block per id in list order. An empty list gives "".
 		/// </summary>
-		private string a(List<int> ids, string template)
+		private string BuildVaccineBlocks(List<int> ids, string template)
 		{
 			StringBuilder builder = new StringBuilder();
 			for (int i = 0; i < ids.Count; i++)
 			{
 				int examId = ids[i];
-				builder.Append(this.wuu(examId, template));
+				builder.Append(this.BuildVaccineBlock(examId, template));
 			}
 			return builder.ToString();
 		}

@@ -140,7 +140,7 @@ namespace EvviZo
 			// screen) set to the karte's customer.
 			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
-			zR(sender, e);
+			OnFormHiding(sender, e);
 		}
 
 		private void BtnDetail_Clicked(object sender, EventArgs e)
@@ -151,7 +151,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			using (DialogReceptionHistory dialog = new DialogReceptionHistory(mta.aam, mta.w))
+			using (DialogReceptionHistory dialog = new DialogReceptionHistory(CurrentKarte.aam, CurrentKarte.w))
 			{
 				dialog.ShowDialog(this);
 			}
@@ -179,7 +179,7 @@ namespace EvviZo
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					command.CommandText = "SELECT * FROM " + global::w.ac.TBL_HOSP + " WHERE gairai_id = @pet_id";
-					command.Parameters.AddWithValue("@pet_id", mta.w);
+					command.Parameters.AddWithValue("@pet_id", CurrentKarte.w);
 					hosp.Load(command.ExecuteReader());
 				}
 			}
@@ -242,10 +242,10 @@ namespace EvviZo
 			}
 			string date = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]);
 			int historyId = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[(string)global::g.kk.ahax()]);
-			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(historyId, date, msz, mta, 0, row);
+			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(historyId, date, CurrentCustomer, CurrentKarte, 0, row);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -260,7 +260,7 @@ namespace EvviZo
 			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(row);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
+				ShowConsultDay(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ahbi()]));
 			}
 		}
 
@@ -330,23 +330,23 @@ namespace EvviZo
 				MessageBox.Show("処置・処方を削除できませんでした。" + ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				return;
 			}
-			F(mta.w, date);
+			ShowConsultDay(CurrentKarte.w, date);
 		}
 
 		private void DeleteSoapButton_Click(object sender, EventArgs e)
 		{
-			// The SOAP of the chosen row goes (wl asks first and reads the day again).
+			// The SOAP of the chosen row goes (DeleteSoap asks first and reads the day again).
 			System.Data.DataRow row = SelectedListRow(GrdSoap);
 			if (row != null)
 			{
-				wl(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[0]));
+				DeleteSoap(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(row[0]));
 			}
 		}
 
 		private void DropDownClosed(object sender, FormClosedEventArgs e)
 		{
-			// CallCommand offers the same list as the output button's wx.
-			__n6b86b273ff34fce19d6b804e(sender, e);
+			// CallCommand offers the same list as the output button's HistoryDropDownButton2_MouseClick.
+			OutputItems_FormClosed(sender, e);
 		}
 
 		private void FormClosed_selectedDayNomi(object sender, FormClosingEventArgs e)
@@ -411,15 +411,15 @@ namespace EvviZo
 		private void PictureDibTitleItemLastTimerTick(object sender, EventArgs e)
 		{
 			// While the button is held the daily karte moves up one step a tick.
-			mzw = ScrollDailyKarte(mzw, -20);
+			TitleItemLastTimer = ScrollDailyKarte(TitleItemLastTimer, -20);
 		}
 
 		private void PictureDibTitleItemNextTimerTick(object sender, EventArgs e)
 		{
-			mzx = ScrollDailyKarte(mzx, 20);
+			TitleItemNextTimer = ScrollDailyKarte(TitleItemNextTimer, 20);
 		}
 
-		private void __nd4735e3a265e16eee03f5971(object sender, PaintEventArgs e)
+		private void buttonProjectDate_Paint(object sender, PaintEventArgs e)
 		{
 		}
 
@@ -449,9 +449,9 @@ namespace EvviZo
 
 		private void bkGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected stool exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvq).
+			// The selected stool exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of BenExamTable).
 			int index = bkGrid.Row - bkGrid.Rows.Fixed;
-			object id = index >= 0 && mvq != null && index < mvq.Rows.Count ? mvq.Rows[index][(string)global::g.kk.anqy()] : null;
+			object id = index >= 0 && BenExamTable != null && index < BenExamTable.Rows.Count ? BenExamTable.Rows[index][(string)global::g.kk.anqy()] : null;
 			benExamButton.Tag = id;
 			bkDelButton.Tag = id;
 			bkEditButton.Tag = id;
@@ -469,18 +469,18 @@ namespace EvviZo
 		private void btnAairy_Click(object sender, EventArgs e)
 		{
 			// The pet's allergies are kept in the karte's basic information (DialogEkarteBasicInfo).
-			yY(sender, e);
+			BLastDayCheck_Click(sender, e);
 		}
 
 		private void btnReloadRep_Click(object sender, EventArgs e)
 		{
-			FillListGrid(GrdRep, myp);
+			FillListGrid(GrdRep, TreatTable);
 			c1FlexGridRep_SelChange(GrdRep, e);
 		}
 
 		private void btnReloadSoap_Click(object sender, EventArgs e)
 		{
-			FillListGrid(GrdSoap, myl);
+			FillListGrid(GrdSoap, SoapTable);
 			c1FlexGridSoap_SelChange(GrdSoap, e);
 		}
 
@@ -514,7 +514,7 @@ namespace EvviZo
 		{
 		}
 
-		private void d4(object sender, EventArgs e)
+		private void HistoryButton6_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -522,57 +522,37 @@ namespace EvviZo
 		{
 		}
 
-		private void dC(object sender, EventArgs e)
+		private void HistoryButton7_Click(object sender, EventArgs e)
 		{
-		}
-
-		private void dD(object sender, EventArgs e)
-		{
-			HideLabelToolTip(sender, e);
-		}
-
-		private void dU(object sender, EventArgs e)
-		{
-			label_EnabledChanged(sender, e);
-		}
-
-		private void dV(object sender, EventArgs e)
-		{
-			label_EnabledChanged(sender, e);
 		}
 
 		private void dailyWebBrowser_DocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs e)
 		{
-			nak(sender, e);
+			WebBrowser1_DocumentCompleted(sender, e);
 		}
 
 		private void dailyWebBrowser_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e)
 		{
-			F(sender, e);
+			WebBrowser1_PreviewKeyDown(sender, e);
 		}
 
-		private void df(object sender, EventArgs e)
+		private void HistoryButton2_Click(object sender, EventArgs e)
 		{
 		}
 
 		private void dispHistoryRadio_Click(object sender, EventArgs e)
 		{
 			// The karte of the day is shown again, now with the consults before it.
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
 		private void dispOneRadio_Click(object sender, EventArgs e)
 		{
 			// The karte of the day is shown again, now alone.
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
-		private void dp(object sender, EventArgs e)
-		{
-			HideLabelToolTip(sender, e);
-		}
-
-		private void eQ(object sender, EventArgs e)
+		private void HistoryButton9_Click(object sender, EventArgs e)
 		{
 			// The comment (consultation record) of the day shown, beside the comment panel: edited
 			// when the day has one, else added.
@@ -580,21 +560,21 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			System.Data.DataRow[] comments = mwv == null ? new System.Data.DataRow[0] : mwv.Select((string)global::g.kk.ahbi() + " = '" + date.Replace("'", "''") + "'");
+			string date = GetShownConsultDate();
+			System.Data.DataRow[] comments = CommentTable == null ? new System.Data.DataRow[0] : CommentTable.Select((string)global::g.kk.ahbi() + " = '" + date.Replace("'", "''") + "'");
 			if (comments.Length > 0)
 			{
 				if (EditConsultComment(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(comments[0][0])))
 				{
-					F(mta.w, date);
+					ShowConsultDay(CurrentKarte.w, date);
 				}
 				return;
 			}
-			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(date, mta.w);
+			DialogConsultCommentAddEdit dialog = new DialogConsultCommentAddEdit(date, CurrentKarte.w);
 			dialog.ShowDialog(this);
 			if (dialog.is_registered && AddConsultComment(dialog.co_ds))
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -605,7 +585,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			AddConsultDay(wqv());
+			AddConsultDay(GetShownConsultDate());
 		}
 
 		private void ekarteAddConsultTodayButton_Click(object sender, EventArgs e)
@@ -690,28 +670,28 @@ namespace EvviZo
 			}
 			if (radio == ekarteImgDataAllRadio)
 			{
-				wth();
+				ShowAllAttachments();
 			}
 			else if (radio == ekarteImgDataImgRadio)
 			{
-				p(Texts.InfoImg);
+				ShowAttachmentsOfKind(Texts.InfoImg);
 			}
 			else if (radio == ekarteImgDataPdfRadio)
 			{
-				p(Texts.InfoPdf);
+				ShowAttachmentsOfKind(Texts.InfoPdf);
 			}
 			else if (radio == ekarteImgDataSchemaRadio)
 			{
-				p(Texts.InfoMemo);
+				ShowAttachmentsOfKind(Texts.InfoMemo);
 			}
 			else if (radio == ekarteImgDataMovieRadio)
 			{
-				p(Texts.InfoMov);
+				ShowAttachmentsOfKind(Texts.InfoMov);
 			}
 			// The image list (画像一覧) of the pet is read again.
-			if (mta != null)
+			if (CurrentKarte != null)
 			{
-				DispImageGrid(mta.w);
+				DispImageGrid(CurrentKarte.w);
 			}
 		}
 
@@ -723,23 +703,23 @@ namespace EvviZo
 		private void ekarteKensaComboBox_SelectionChangeCommitted(object sender, EventArgs e)
 		{
 			// The chosen exam is added to the consult day the e-karte shows.
-			string day = wqv();
+			string day = GetShownConsultDate();
 			switch (ekarteKensaComboBox.SelectedIndex)
 			{
 				case 0:
-					Z(day);
+					AddBloodExam(day);
 					break;
 				case 1:
-					I(day);
+					AddFilaExam(day);
 					break;
 				case 2:
-					Y(day);
+					AddNekoExam(day);
 					break;
 				case 3:
-					n(day);
+					AddNyoExam(day);
 					break;
 				case 4:
-					k(day);
+					AddBenExam(day);
 					break;
 			}
 		}
@@ -750,11 +730,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(mta.w, date);
+			string date = GetShownConsultDate();
+			DialogEkarteMedicalRecord dialog = new DialogEkarteMedicalRecord(CurrentKarte.w, date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -764,11 +744,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(mta.w, FindHistoryId(mta.w, date), date);
+			string date = GetShownConsultDate();
+			DialogEkarteMedicalMemo dialog = new DialogEkarteMedicalMemo(CurrentKarte.w, FindHistoryId(CurrentKarte.w, date), date);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -783,10 +763,10 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			if (a(FindHistoryId(mta.w, date), mta.w, date))
+			string date = GetShownConsultDate();
+			if (AddSchema(FindHistoryId(CurrentKarte.w, date), CurrentKarte.w, date))
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -796,11 +776,11 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(mta.w, FindHistoryId(mta.w, date));
+			string date = GetShownConsultDate();
+			DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(CurrentKarte.w, FindHistoryId(CurrentKarte.w, date));
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
@@ -812,7 +792,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (SaveSpec(0, FindHistoryId(mta.w, wqv())))
+			if (SaveSpec(0, FindHistoryId(CurrentKarte.w, GetShownConsultDate())))
 			{
 				ShowSpecList();
 			}
@@ -834,7 +814,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			DialogEkarteAccont dialog = new DialogEkarteAccont(specId, "", msz, mta);
+			DialogEkarteAccont dialog = new DialogEkarteAccont(specId, "", CurrentCustomer, CurrentKarte);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
 				ShowSpecList();
@@ -870,17 +850,17 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
-			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, msz, mta, 0);
+			string date = GetShownConsultDate();
+			DialogEkarteTreatAndPs dialog = new DialogEkarteTreatAndPs(-1, date, CurrentCustomer, CurrentKarte, 0);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				F(mta.w, date);
+				ShowConsultDay(CurrentKarte.w, date);
 			}
 		}
 
 		private void ekarteViewerButton_Click(object sender, EventArgs e)
 		{
-			nbt(sender, e);
+			OpenLinkedViewer(sender, e);
 		}
 
 		private void ekarteYobouAddDropDownButton_Click(object sender, EventArgs e)
@@ -891,23 +871,23 @@ namespace EvviZo
 		private void ekarteYobouComboBox_SelectionChangeCommitted(object sender, EventArgs e)
 		{
 			// The chosen prevention is added to the consult day the e-karte shows.
-			string day = wqv();
+			string day = GetShownConsultDate();
 			switch (ekarteYobouComboBox.SelectedIndex)
 			{
 				case 0:
-					if (K(day))
+					if (EnsureConsultHistory(day))
 					{
-						U(day);
+						OpenVaccineAdd(day);
 					}
 					break;
 				case 1:
-					__n4b227777d4dd1fc61c6f884f(day);
+					AddFilaria(day);
 					break;
 				case 2:
-					i(day);
+					AddNomi(day);
 					break;
 				case 3:
-					l(day);
+					AddKyoken(day);
 					break;
 			}
 		}
@@ -946,9 +926,9 @@ namespace EvviZo
 
 		private void fkGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected filaria exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvi).
+			// The selected filaria exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of FilaExamTable).
 			int index = fkGrid.Row - fkGrid.Rows.Fixed;
-			object id = index >= 0 && mvi != null && index < mvi.Rows.Count ? mvi.Rows[index][(string)global::g.kk.anqv()] : null;
+			object id = index >= 0 && FilaExamTable != null && index < FilaExamTable.Rows.Count ? FilaExamTable.Rows[index][(string)global::g.kk.anqv()] : null;
 			fkPrintButton.Tag = id;
 			fkDelButton.Tag = id;
 			fkEditButton.Tag = id;
@@ -965,20 +945,15 @@ namespace EvviZo
 
 		private void fkPrintButton_Click(object sender, EventArgs e)
 		{
-			wa(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+			OpenFilaExamCertificateSetting(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
-		private void g5(object sender, EventArgs e)
+		private void BPet_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void gX(object sender, EventArgs e)
+		private void HistoryButton11_Click(object sender, EventArgs e)
 		{
-		}
-
-		private void h(object sender, FormClosingEventArgs e)
-		{
-			FilariaExamAdd_FormClosing(sender, e);
 		}
 
 		private void historyGrid_OwnerDrawCell(object sender, C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
@@ -999,19 +974,19 @@ namespace EvviZo
 		{
 			if (imageDataAllRadio.Checked)
 			{
-				wth();
+				ShowAllAttachments();
 			}
 			else if (imageDataImgRadio.Checked)
 			{
-				p(Texts.InfoImg);
+				ShowAttachmentsOfKind(Texts.InfoImg);
 			}
 			else if (imageDataPdfRadio.Checked)
 			{
-				p(Texts.InfoPdf);
+				ShowAttachmentsOfKind(Texts.InfoPdf);
 			}
 			else if (imageDataMovieRadio.Checked)
 			{
-				p(Texts.InfoMov);
+				ShowAttachmentsOfKind(Texts.InfoMov);
 			}
 		}
 
@@ -1025,7 +1000,7 @@ namespace EvviZo
 
 		private void kngraphCloseButton_Click(object sender, EventArgs e)
 		{
-			__n2c624232cdd221771294dfbb(false);
+			ShowGraphPanel(false);
 		}
 
 		private void kyDelButton_Click(object sender, EventArgs e)
@@ -1045,7 +1020,7 @@ namespace EvviZo
 				selectDay.Dispose();
 				if (isOk)
 				{
-					l(selectedDay);
+					AddKyoken(selectedDay);
 				}
 			};
 			frm_selectday_ky.Show();
@@ -1065,11 +1040,11 @@ namespace EvviZo
 			lblEdTerm.Text = date.Text;
 		}
 
-		private void nat(object sender, EventArgs e)
+		private void buttonProjectDate_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void nbb(object sender, EventArgs e)
+		private void BLastDayCheckClear_Click(object sender, EventArgs e)
 		{
 			// Clears the last-day check's days and treatment kind.
 			FromLastDays.Text = "";
@@ -1096,9 +1071,9 @@ namespace EvviZo
 
 		private void nkGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected cat exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of mvk).
+			// The selected cat exam goes to the panel's print, delete and edit buttons (grid row N is row N - 1 of NekoExamTable).
 			int index = nkGrid.Row - nkGrid.Rows.Fixed;
-			object id = index >= 0 && mvk != null && index < mvk.Rows.Count ? mvk.Rows[index][(string)global::g.kk.anqw()] : null;
+			object id = index >= 0 && NekoExamTable != null && index < NekoExamTable.Rows.Count ? NekoExamTable.Rows[index][(string)global::g.kk.anqw()] : null;
 			nkPrintButton.Tag = id;
 			nkDelButton.Tag = id;
 			nkEditButton.Tag = id;
@@ -1115,7 +1090,7 @@ namespace EvviZo
 
 		private void nkPrintButton_Click(object sender, EventArgs e)
 		{
-			wc(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+			OpenNekoExamCertificateSetting(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nomiDelButton_Click(object sender, EventArgs e)
@@ -1146,14 +1121,14 @@ namespace EvviZo
 			{
 				return;
 			}
-			T(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
+			OpenNyoExamEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(((Control)sender).Tag));
 		}
 
 		private void nyGrid_SelChange(object sender, EventArgs e)
 		{
-			// The selected urine exam goes to the panel's delete and edit buttons (grid row N is row N - 1 of mvm).
+			// The selected urine exam goes to the panel's delete and edit buttons (grid row N is row N - 1 of NyoExamTable).
 			int index = nyGrid.Row - nyGrid.Rows.Fixed;
-			object id = index >= 0 && mvm != null && index < mvm.Rows.Count ? mvm.Rows[index][(string)global::g.kk.anqx()] : null;
+			object id = index >= 0 && NyoExamTable != null && index < NyoExamTable.Rows.Count ? NyoExamTable.Rows[index][(string)global::g.kk.anqx()] : null;
 			nyDelButton.Tag = id;
 			nyEditButton.Tag = id;
 		}
@@ -1167,17 +1142,17 @@ namespace EvviZo
 			selectDay.Show();
 		}
 
-		private void sJ(object sender, EventArgs e)
+		private void BSearchcb_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void sX(object sender, EventArgs e)
+		private void HistoryGrid2_SelChange(object sender, EventArgs e)
 		{
 		}
 
 		private void tab_MeasureTab(object sender, C1.Win.C1Command.MeasureTabEventArgs e)
 		{
-			a(sender, e);
+			SetTabWidth(sender, e);
 		}
 
 		private void tab_SelectedIndexChanged(object sender, EventArgs e)
@@ -1216,12 +1191,7 @@ namespace EvviZo
 			dropDown.Show();
 		}
 
-		private void w4(object sender, KeyPressEventArgs e)
-		{
-			DateTextBox_KeyPress(sender, e);
-		}
-
-		private void wj(object sender, EventArgs e)
+		private void HistoryButton1_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -1229,7 +1199,7 @@ namespace EvviZo
 		{
 		}
 
-		private void y1(object sender, EventArgs e)
+		private void BCableFilter_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -1237,77 +1207,62 @@ namespace EvviZo
 		{
 		}
 
-		private void y5(object sender, EventArgs e)
+		private void BFilter_Click(object sender, EventArgs e)
 		{
 			// The kinds of entry the karte shows are chosen below the filter button; the karte of the
 			// day is shown again with them.
-			if (mzp == null)
+			if (HistoryFilterShown == null)
 			{
-				mzp = new bool[] { true, true, true, true, true, true, true };
+				HistoryFilterShown = new bool[] { true, true, true, true, true, true, true };
 			}
 			Control button = (Control)sender;
-			DialogEkarteHistoryFilter filter = new DialogEkarteHistoryFilter(button.PointToScreen(new System.Drawing.Point(0, button.Height)), Array.TrueForAll(mzp, shown => shown), mzp);
+			DialogEkarteHistoryFilter filter = new DialogEkarteHistoryFilter(button.PointToScreen(new System.Drawing.Point(0, button.Height)), Array.TrueForAll(HistoryFilterShown, shown => shown), HistoryFilterShown);
 			if (filter.ShowDialog(this) != DialogResult.OK)
 			{
 				return;
 			}
 			if (filter.is_disp_all)
 			{
-				for (int i = 0; i < mzp.Length; i++)
+				for (int i = 0; i < HistoryFilterShown.Length; i++)
 				{
-					mzp[i] = true;
+					HistoryFilterShown[i] = true;
 				}
 			}
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
-		private void y7(object sender, EventArgs e)
-		{
-			HideLabelToolTip(sender, e);
-		}
-
-		private void yB(object sender, EventArgs e)
+		private void HistoryGrid_SelChange(object sender, EventArgs e)
 		{
 		}
 
-		private void yF(object sender, EventArgs e)
-		{
-			DateTextBox_Leave(sender, e);
-		}
-
-		private void yJ(object sender, EventArgs e)
+		private void CableFilOut_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yK(object sender, EventArgs e)
+		private void SortKeyCB_TextChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yL(object sender, EventArgs e)
+		private void FilOptTri_CheckedChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yQ(object sender, EventArgs e)
-		{
-			label_EnabledChanged(sender, e);
-		}
-
-		private void yR(object sender, EventArgs e)
+		private void SickNameHiSearch_Click(object sender, EventArgs e)
 		{
 			// The disease name is chosen from the diagnosis list into its box.
 			TextBox sickName = SickNameHi;
 			new DialogDiagnosisList(ref sickName).ShowDialog(this);
 		}
 
-		private void yU(object sender, EventArgs e)
+		private void FilOptVie_CheckedChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yV(object sender, EventArgs e)
+		private void BCopy_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yW(object sender, EventArgs e)
+		private void HistoryButton3_Click(object sender, EventArgs e)
 		{
 		}
 
@@ -1315,22 +1270,22 @@ namespace EvviZo
 		{
 		}
 
-		private void yb(object sender, EventArgs e)
+		private void HistoryComboBox1_Enter(object sender, EventArgs e)
 		{
 		}
 
-		private void yc(object sender, EventArgs e)
+		private void HistoryGrid1_SelChange(object sender, EventArgs e)
 		{
 		}
 
-		private void yd(object sender, EventArgs e)
+		private void SortKeyCB_SelectionChangeCommitted(object sender, EventArgs e)
 		{
 		}
 
-		private void yf(object sender, EventArgs e)
+		private void HeadingLink_Click(object sender, EventArgs e)
 		{
-			// A link of a record's heading on the karte's page (nak joins it): a() wrote the link
-			// (mxi, mxk, mxj, mxl), the record's kind (mxm ... mxw) and the record's id before the
+			// A link of a record's heading on the karte's page (WebBrowser1_DocumentCompleted joins it): InsertLinkTags wrote the link
+			// (CertificateLink, LabelLink, EditLink, DeleteLink), the record's kind (SoapKind ... KyokenKind) and the record's id before the
 			// heading; the kind's dispatcher does the link's job for the record.
 			HtmlElement element = sender as HtmlElement;
 			if (element == null)
@@ -1345,231 +1300,144 @@ namespace EvviZo
 			}
 			string link = tag[0];
 			string kind = tag[1];
-			if (kind == mxm)
+			if (kind == SoapKind)
 			{
-				y(link, id);
+				HandleSoapLink(link, id);
 			}
-			else if (kind == mxn)
+			else if (kind == CommentKind)
 			{
-				t(link, id);
+				HandleCommentLink(link, id);
 			}
-			else if (kind == mxo)
+			else if (kind == BloodExamKind)
 			{
 				// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
-				wvt(link, id, wqv());
+				HandleBloodExamLink(link, id, GetShownConsultDate());
 			}
-			else if (kind == mxp)
+			else if (kind == FilaExamKind)
 			{
-				v(link, id);
+				HandleFilaExamLink(link, id);
 			}
-			else if (kind == mxq)
+			else if (kind == NekoExamKind)
 			{
-				G(link, id);
+				HandleNekoExamLink(link, id);
 			}
-			else if (kind == mxr)
+			else if (kind == NyoExamKind)
 			{
-				H(link, id);
+				HandleNyoExamLink(link, id);
 			}
-			else if (kind == mxs)
+			else if (kind == BenExamKind)
 			{
-				r(link, id);
+				HandleBenExamLink(link, id);
 			}
-			else if (kind == mxt)
+			else if (kind == VacKind)
 			{
-				q(link, id);
+				HandleVaccineLink(link, id);
 			}
-			else if (kind == mxu)
+			else if (kind == FilaKind)
 			{
-				K(link, id);
+				HandleFilariaLink(link, id);
 			}
-			else if (kind == mxv)
+			else if (kind == NomiKind)
 			{
-				s(link, id);
+				HandleNomiLink(link, id);
 			}
-			else if (kind == mxw)
+			else if (kind == KyokenKind)
 			{
-				d(link, id);
+				HandleKyokenLink(link, id);
 			}
 		}
 
-		private void yg(object sender, EventArgs e)
-		{
-			DateTextBox_Enter(sender, e);
-		}
-
-		private void yo(object sender, EventArgs e)
+		private void FilOptAll_CheckedChanged(object sender, EventArgs e)
 		{
 		}
 
-		private void yq(object sender, EventArgs e)
+		private void Panel15_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yr(object sender, EventArgs e)
+		private void BHos_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void ys(object sender, EventArgs e)
+		private void SortKeyCB_DropDownClosed(object sender, EventArgs e)
 		{
 		}
 
-		private void yv(object sender, EventArgs e)
+		private void HistoryButton5_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yw(object sender, EventArgs e)
+		private void HistoryButton8_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yx(object sender, EventArgs e)
+		private void BSearch_Click(object sender, EventArgs e)
 		{
 		}
 
-		private void yy(object sender, EventArgs e)
+		private void SortKeyCB_SelectedIndexChanged(object sender, EventArgs e)
 		{
 		}
 
-		// Handlers of the dialogs and grids under the obfuscated names the wrappers and ќ use.
-
-		private void E(object sender, PaintEventArgs e)
-		{
-			OverlayPaint(sender, e);
-		}
-
-		private void W(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
-		{
-			Grid_BeforeMouseDown(sender, e);
-		}
-
-		private void h(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
-		{
-			GridRangeEvent(sender, e);
-		}
-
-		private void w9(object sender, MouseEventArgs e)
+		private void HistoryDropDownButton1_MouseClick(object sender, MouseEventArgs e)
 		{
 		}
 
-		private void G(object sender, FormClosingEventArgs e)
-		{
-			DialogBenExamAddEdit_Closing(sender, e);
-		}
-
-		private void G(object sender, FormClosedEventArgs e)
+		private void FilariaList_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			// The filaria list may have changed records: the day shown is read again.
-			wqk();
+			RefreshConsultDay();
 		}
 
-		private void H(object sender, FormClosingEventArgs e)
+		private void OutputItems_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			DialogBenExamAddEdit_Closing(sender, e);
-		}
-
-		private void Q(object sender, FormClosingEventArgs e)
-		{
-			FilariaAddEdit_FormClosing(sender, e);
-		}
-
-		private void s(object sender, FormClosingEventArgs e)
-		{
-			FilariaAddEdit_FormClosing(sender, e);
-		}
-
-		private void W(object sender, FormClosingEventArgs e)
-		{
-			KyokenAddEdit_FormClosing(sender, e);
-		}
-
-		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosingEventArgs e)
-		{
-			KyokenAddEdit_FormClosing(sender, e);
-		}
-
-		private void __n6b86b273ff34fce19d6b804e(object sender, FormClosedEventArgs e)
-		{
-			// The choice of the output button's list (wx; DropDownItems hands back the key's last
+			// The choice of the output button's list (HistoryDropDownButton2_MouseClick; DropDownItems hands back the key's last
 			// character): the first puts the karte out at once, as the button itself does; the
-			// second asks for the consult day first, whose calendar hands it on (t).
+			// second asks for the consult day first, whose calendar hands it on (ConsultDaySelector_FormClosed).
 			DropDownItems items = (DropDownItems)sender;
 			string choice = items.ret;
 			System.Drawing.Point location = items.Location;
 			items.Dispose();
 			if (choice == Microsoft.VisualBasic.Strings.Right((string)global::g.kk.zaf(), 1))
 			{
-				o();
+				OutputFcrKarte();
 			}
 			else if (choice == Microsoft.VisualBasic.Strings.Right((string)global::g.kk.zag(), 1))
 			{
 				FormSelectConsultDay selectDay = new FormSelectConsultDay();
 				selectDay.Location = location;
-				selectDay.FormClosed += t;
+				selectDay.FormClosed += ConsultDaySelector_FormClosed;
 				selectDay.Show();
 			}
 		}
 
-		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosingEventArgs e)
-		{
-			NomiAddEdit_FormClosing(sender, e);
-		}
-
-		private void y(object sender, FormClosingEventArgs e)
-		{
-			NomiAddEdit_FormClosing(sender, e);
-		}
-
-		private void __n7902699be42c8a8e46fbbb45(object sender, FormClosedEventArgs e)
-		{
-			frm_selectday_va_FormClosed(sender, e);
-		}
-
-		private void a(object sender, FormClosedEventArgs e)
-		{
-			frm_item_va_FormClosed(sender, e);
-		}
-
-		private void b(object sender, FormClosingEventArgs e)
+		private void VaccineDialog_FormClosing(object sender, FormClosingEventArgs e)
 		{
 			// The vaccine dialog's closing, as the other records' dialogs' (FilariaAddEdit_FormClosing):
 			// the vaccine is saved and its certificate offered.
 			ShowVaccineCertificate((DialogVaccineAddEdit)sender);
 		}
 
-		private void q(object sender, FormClosingEventArgs e)
+		private void SecondVaccineDialog_FormClosing(object sender, FormClosingEventArgs e)
 		{
 			// The vaccine dialog's closing, as the other records' dialogs' (FilariaAddEdit_FormClosing):
 			// the vaccine is saved and its certificate offered.
 			ShowVaccineCertificate((DialogVaccineAddEdit)sender);
 		}
 
-		private void r(object sender, FormClosingEventArgs e)
-		{
-			DialogConsultComment_FormClosing(sender, e);
-		}
-
-		private void z(object sender, FormClosingEventArgs e)
-		{
-			DialogConsultComment_FormClosing(sender, e);
-		}
-
-		private void h(object sender, FormClosedEventArgs e)
+		private void VaccineList_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			// The vaccine list may have changed records: the day shown is read again.
-			wqk();
+			RefreshConsultDay();
 		}
 
-		private void __n2c624232cdd221771294dfbb(object sender, FormClosingEventArgs e)
-		{
-			NyoExamAddEdit_FormClosing(sender, e);
-		}
-
-		private void wi(object sender, KeyPressEventArgs e)
+		private void txt_FilterKeyword_KeyPress(object sender, KeyPressEventArgs e)
 		{
 			// Enter in the keyword box filters as the filter button does.
 			if (e.KeyChar == (char)Keys.Enter)
 			{
 				e.Handled = true;
-				y5(BFilter, EventArgs.Empty);
+				BFilter_Click(BFilter, EventArgs.Empty);
 			}
 		}
 
@@ -1580,7 +1448,7 @@ namespace EvviZo
 			{
 				return;
 			}
-			string date = wqv();
+			string date = GetShownConsultDate();
 			using (DialogConsultHistoryDelete confirm = new DialogConsultHistoryDelete(date))
 			{
 				if (confirm.ShowDialog(this) != DialogResult.Yes)
@@ -1595,7 +1463,7 @@ namespace EvviZo
 					connection.Open();
 					System.Data.SqlClient.SqlCommand command = connection.CreateCommand();
 					command.CommandText = "DELETE FROM " + global::w.ac.TBL_CONSULT_HISTORY + " WHERE gairai_id = @pet_id AND consult_day = @consult_day";
-					command.Parameters.AddWithValue("@pet_id", mta.w);
+					command.Parameters.AddWithValue("@pet_id", CurrentKarte.w);
 					command.Parameters.AddWithValue("@consult_day", date);
 					command.ExecuteNonQuery();
 				}
@@ -1611,25 +1479,15 @@ namespace EvviZo
 		private void BRecheck_Click(object sender, EventArgs e)
 		{
 			// The karte of the day shown is read again.
-			ShowConsultDay(wqv());
+			ShowConsultDay(GetShownConsultDate());
 		}
 
-		private void wq(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
-		{
-			a(sender, e);
-		}
-
-		// WM_SETREDRAW (muf) stops and restarts the drawing of a control while it is refilled.
+		// WM_SETREDRAW stops and restarts the drawing of a control while it is refilled.
 		[DllImport("user32.dll")]
 		private static extern IntPtr SendMessage(HandleRef hWnd, int msg, IntPtr wParam, IntPtr lParam);
 
 		// Image.GetThumbnailImageAbort callbacks: thumbnails are never cancelled.
-		private bool wrj()
-		{
-			return false;
-		}
-
-		private bool wpk()
+		private bool NeverAbortThumbnail()
 		{
 			return false;
 		}

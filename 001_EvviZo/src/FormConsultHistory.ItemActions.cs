@@ -13,7 +13,7 @@ namespace EvviZo
 {
     public partial class FormConsultHistory : Form
     {
-        private string a(DataRow dr, string Comment, int MaxLen)
+        private string FillNoteTemplate(DataRow dr, string Comment, int MaxLen)
         {
             string Adoctor = Conversions.ToString(dr[global::g.kk.ahbq()]);
             string Vdoctor = "";
@@ -88,166 +88,166 @@ namespace EvviZo
             return Comment;
         }
 
-        private void nak(object sender, WebBrowserDocumentCompletedEventArgs args)
+        private void WebBrowser1_DocumentCompleted(object sender, WebBrowserDocumentCompletedEventArgs args)
         {
             WebBrowser browser = (WebBrowser)sender;
             string tag_name = global::g.kk.anqz();
             HtmlElementCollection elements = browser.Document.GetElementsByTagName(tag_name);
             foreach (HtmlElement element in elements)
             {
-                element.Click -= yf;
-                element.Click += yf;
+                element.Click -= HeadingLink_Click;
+                element.Click += HeadingLink_Click;
             }
 
             HtmlElement body = browser.Document.Body;
             body.Style = body.Style + global::g.kk.anra();
         }
 
-        private void wvt(string type, int hakenIndex, string miruTermed)
+        private void HandleBloodExamLink(string type, int hakenIndex, string miruTermed)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        u(hakenIndex);
+                        OpenBloodExamCertificateSetting(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        wD(hakenIndex);
+                        PrintBloodExamLabel(hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        Q(hakenIndex, miruTermed);
+                        EditBloodExam(hakenIndex, miruTermed);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        __n7902699be42c8a8e46fbbb45(hakenIndex, miruTermed);
+                        DeleteBloodExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void v(string type, int hakenIndex)
+        private void HandleFilaExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        wa(hakenIndex);
+                        OpenFilaExamCertificateSetting(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.FilaExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.FilaExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wR(hakenIndex);
+                        EditFilaExam(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        w6(hakenIndex);
+                        DeleteFilaExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void G(string type, int hakenIndex)
+        private void HandleNekoExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        wc(hakenIndex);
+                        OpenNekoExamCertificateSetting(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.NekoExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.NekoExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wT(hakenIndex);
+                        EditNekoExam(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        wO(hakenIndex);
+                        DeleteNekoExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void H(string type, int hakenIndex)
+        private void HandleNyoExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        wQ(hakenIndex);
+                        OpenNyoExamCertificateSetting(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.NyoExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.NyoExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wL(hakenIndex);
+                        EditNyoExam(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        wB(hakenIndex);
+                        DeleteNyoExam(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void r(string type, int hakenIndex)
+        private void HandleBenExamLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        we(hakenIndex);
+                        OpenBenExamCertificateSetting(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.BenExam, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.BenExam, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wU(hakenIndex);
+                        EditBenExam(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        w5(hakenIndex);
+                        DeleteBenExam(hakenIndex);
                         break;
                     }
             }
@@ -257,7 +257,7 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
                         wo(hakenIndex);
                         break;
@@ -265,121 +265,121 @@ namespace EvviZo
             }
         }
 
-        private void q(string type, int hakenIndex)
+        private void HandleVaccineLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        wH(hakenIndex);
+                        vaccineCertificateSettingToolStripMenuItem1(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.Vac, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Vac, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wp(hakenIndex);
+                        exportConsultCertificate(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        wZ(hakenIndex);
+                        exportMemo_VaccineV2(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void K(string type, int hakenIndex)
+        private void HandleFilariaLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        wK(hakenIndex);
+                        filariaCertificateSettingToolStripMenuItem(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.Fila, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Fila, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wI(hakenIndex);
+                        exportConsultCertificateFilaria(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        wY(hakenIndex);
+                        exportMemoFilaria(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void s(string type, int hakenIndex)
+        private void HandleNomiLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxk:
+                case var @case when @case == LabelLink:
                     {
-                        a(ConsultTypeEnum.Nomi, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Nomi, hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxj:
+                case var case1 when case1 == EditLink:
                     {
-                        wn(hakenIndex);
+                        exportConsultCertificateNomi(hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxl:
+                case var case2 when case2 == DeleteLink:
                     {
-                        wk(hakenIndex);
+                        exportMemoNomi(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void d(string type, int hakenIndex)
+        private void HandleKyokenLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxi:
+                case var @case when @case == CertificateLink:
                     {
-                        wE(hakenIndex);
+                        vaccineCertificateSettingToolStripMenuItem2(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxk:
+                case var case1 when case1 == LabelLink:
                     {
-                        a(ConsultTypeEnum.Kyoken, hakenIndex);
+                        PrintLabel(ConsultTypeEnum.Kyoken, hakenIndex);
                         break;
                     }
 
-                case var case2 when case2 == mxj:
+                case var case2 when case2 == EditLink:
                     {
-                        wf(hakenIndex);
+                        exportConsultCertificateKyoken(hakenIndex);
                         break;
                     }
 
-                case var case3 when case3 == mxl:
+                case var case3 when case3 == DeleteLink:
                     {
-                        wC(hakenIndex);
+                        exportMemoKyoken(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void a(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void LoadSoapTable(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)
@@ -405,13 +405,13 @@ namespace EvviZo
                 sql_cmd.CommandText = sb.ToString();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                myl = dt_work.Clone();
+                SoapTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i1 = 0;
                 for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
                 {
                     DataRow dr = dr_arr[i1];
-                    myl.ImportRow(dr);
+                    SoapTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -422,25 +422,25 @@ namespace EvviZo
             }
         }
 
-        private void y(string type, int hakenIndex)
+        private void HandleSoapLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
-                        wi(hakenIndex);
+                        EditSoap(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxl:
+                case var case1 when case1 == DeleteLink:
                     {
-                        wl(hakenIndex);
+                        DeleteSoap(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void wl(int hakenIndex)
+        private void DeleteSoap(int hakenIndex)
         {
             var rcd = global::w.EtcFunction.CheckLicense(true);
             if (Conversions.ToBoolean(!rcd))
@@ -449,7 +449,7 @@ namespace EvviZo
                 MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk,
                 MessageBoxDefaultButton.Button2) == DialogResult.Yes)
             {
-                DataRow[] dr_arr = myl.Select(global::g.kk.anox() + Conversions.ToString(hakenIndex));
+                DataRow[] dr_arr = SoapTable.Select(global::g.kk.anox() + Conversions.ToString(hakenIndex));
                 if (dr_arr.Length > 0)
                 {
                     DataRow dr = dr_arr[0];
@@ -481,7 +481,7 @@ namespace EvviZo
                         global::w.EtcFunction.ShowNotice(global::g.kk.anoy(), global::EvviZo.My.MyProject.Forms.MDIParentStart);
 
                         // データ取得
-                        F(mta.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
+                        ShowConsultDay(CurrentKarte.w, Conversions.ToString(dr[global::g.kk.ahbi()]));
                     }
                     catch (Exception ex)
                     {
@@ -496,7 +496,7 @@ namespace EvviZo
             }
         }
 
-        private void wq(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void LoadConsultSummaryTable(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)
@@ -522,13 +522,13 @@ namespace EvviZo
                 sql_cmd.CommandText = sb.ToString();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mym = dt_work.Clone();
+                ConsultSummaryTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i1 = 0;
                 for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
                 {
                     DataRow dr = dr_arr[i1];
-                    mym.ImportRow(dr);
+                    ConsultSummaryTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -543,7 +543,7 @@ namespace EvviZo
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
                         wu(hakenIndex);
                         break;
@@ -555,20 +555,20 @@ namespace EvviZo
         /// コメント情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void wq(SqlCommand sql_cmd)
+        private void LoadCommentTable(SqlCommand sql_cmd)
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_COMMENT + global::g.kk.anoh() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anoi() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_COMMENT + global::g.kk.anoh() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anoi() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mwv = dt_work.Clone();
+                CommentTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mwv.ImportRow(dr);
+                    CommentTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -579,121 +579,121 @@ namespace EvviZo
             }
         }
 
-        private void t(string type, int hakenIndex)
+        private void HandleCommentLink(string type, int hakenIndex)
         {
             switch (type ?? "")
             {
-                case var @case when @case == mxj:
+                case var @case when @case == EditLink:
                     {
-                        wm(hakenIndex);
+                        EditComment(hakenIndex);
                         break;
                     }
 
-                case var case1 when case1 == mxl:
+                case var case1 when case1 == DeleteLink:
                     {
-                        wP(hakenIndex);
+                        DeleteComment(hakenIndex);
                         break;
                     }
             }
         }
 
-        private void Z(string haqrdno)
+        private void AddBloodExam(string haqrdno)
         {
-            if (!K(haqrdno))
+            if (!EnsureConsultHistory(haqrdno))
                 return;
-            var sm_kensa = new DialogKensaAddEdit(haqrdno, mta);
+            var sm_kensa = new DialogKensaAddEdit(haqrdno, CurrentKarte);
             sm_kensa.FormClosing += frm_kensa_addedit_FormClosing;
             sm_kensa.ShowDialog(this);
             if (sm_kensa.is_registered)
             {
-                F(mta.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
         }
 
-        private void I(string haqrdno)
+        private void AddFilaExam(string haqrdno)
         {
-            bool exists_data = v(haqrdno);
+            bool exists_data = HasFilaExamOn(haqrdno);
             if (exists_data)
             {
                 MessageBox.Show(global::g.kk.annw(), global::g.kk.annx(),
                     MessageBoxButtons.OK, MessageBoxIcon.Information);
-                F(mta.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
-            else if (K(haqrdno))
+            else if (EnsureConsultHistory(haqrdno))
             {
-                using (var frm_filariaexamadd = new DialogFilariaExamAdd(mta.w, haqrdno))
+                using (var frm_filariaexamadd = new DialogFilariaExamAdd(CurrentKarte.w, haqrdno))
                 {
-                    frm_filariaexamadd.FormClosing += h;
+                    frm_filariaexamadd.FormClosing += FilariaExamAdd_FormClosing;
                     frm_filariaexamadd.ShowDialog();
                     if (frm_filariaexamadd.m_is_regist)
                     {
-                        F(mta.w, haqrdno);
+                        ShowConsultDay(CurrentKarte.w, haqrdno);
                     }
                 }
             }
         }
 
-        private void Y(string haqrdno)
+        private void AddNekoExam(string haqrdno)
         {
-            bool exists_data = G(haqrdno);
+            bool exists_data = HasNekoExamOn(haqrdno);
             if (exists_data)
             {
                 MessageBox.Show(global::g.kk.annu(), global::g.kk.annv(),
                     MessageBoxButtons.OK, MessageBoxIcon.Information);
-                F(mta.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
-            else if (K(haqrdno))
+            else if (EnsureConsultHistory(haqrdno))
             {
-                var sm_kensa = new DialogNekoExamAdd(mta.w, haqrdno);
+                var sm_kensa = new DialogNekoExamAdd(CurrentKarte.w, haqrdno);
                 sm_kensa.FormClosing += NekoExamAdd_FormClosing;
                 sm_kensa.ShowDialog(this);
                 if (sm_kensa.is_registered)
                 {
-                    F(mta.w, haqrdno);
+                    ShowConsultDay(CurrentKarte.w, haqrdno);
                 }
             }
         }
 
-        private void n(string haqrdno)
+        private void AddNyoExam(string haqrdno)
         {
-            if (!K(haqrdno))
+            if (!EnsureConsultHistory(haqrdno))
                 return;
-            var close_form = new DialogNyoExamAddEdit(haqrdno, mvn);
-            close_form.FormClosing += __n2c624232cdd221771294dfbb;
+            var close_form = new DialogNyoExamAddEdit(haqrdno, NyoExamItems);
+            close_form.FormClosing += NyoExamAddEdit_FormClosing;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
-                F(mta.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
         }
 
-        private void k(string haqrdno)
+        private void AddBenExam(string haqrdno)
         {
-            if (!K(haqrdno))
+            if (!EnsureConsultHistory(haqrdno))
                 return;
             var close_form = new DialogBenExamAddEdit(haqrdno);
-            close_form.FormClosing += G;
+            close_form.FormClosing += DialogBenExamAddEdit_Closing;
             close_form.ShowDialog();
             if (close_form.is_registered)
             {
-                F(mta.w, haqrdno);
+                ShowConsultDay(CurrentKarte.w, haqrdno);
             }
         }
 
-        private void nak(SqlCommand sql_cmd)
+        private void LoadBloodExamTable(SqlCommand sql_cmd)
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + global::g.kk.annn() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anno() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_BLOOD_EXAM + global::g.kk.annn() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.anno() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mwa = dt_work.Clone();
+                BloodExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mwa.ImportRow(dr);
+                    BloodExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -708,20 +708,20 @@ namespace EvviZo
         /// フィラリア検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void x(SqlCommand sql_cmd)
+        private void LoadFilaExamTable(SqlCommand sql_cmd)
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_FILA_EXAM + global::g.kk.annm() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_FILA_EXAM + global::g.kk.annm() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvi = dt_work.Clone();
+                FilaExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvi.ImportRow(dr);
+                    FilaExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -736,20 +736,20 @@ namespace EvviZo
         /// 猫白血病検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void c(SqlCommand sql_cmd)
+        private void LoadNekoExamTable(SqlCommand sql_cmd)
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + global::g.kk.annk() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.annl() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_NEKO_EXAM + global::g.kk.annk() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.annl() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvk = dt_work.Clone();
+                NekoExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvk.ImportRow(dr);
+                    NekoExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -764,20 +764,20 @@ namespace EvviZo
         /// 尿検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void gq(SqlCommand sql_cmd)
+        private void LoadNyoExamTable(SqlCommand sql_cmd)
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_NYO_EXAM + global::g.kk.annj() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_NYO_EXAM + global::g.kk.annj() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvm = dt_work.Clone();
+                NyoExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvm.ImportRow(dr);
+                    NyoExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -792,20 +792,20 @@ namespace EvviZo
         /// 糞便検査情報取得
         /// </summary>
         /// <param name="sql_cmd"></param>
-        private void F(SqlCommand sql_cmd)
+        private void LoadBenExamTable(SqlCommand sql_cmd)
         {
             try
             {
-                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_BEN_EXAM + global::g.kk.anni() + Conversions.ToString(mta.w) + global::g.kk.yqa();
+                sql_cmd.CommandText = global::g.kk.ypv() + global::w.ac.TBL_CONSULT_HISTORY + global::g.kk.aahi() + global::w.ac.TBL_BEN_EXAM + global::g.kk.anni() + Conversions.ToString(CurrentKarte.w) + global::g.kk.yqa();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                mvq = dt_work.Clone();
+                BenExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i = 0;
                 for (i = 0; i < dr_arr.Length; i = checked(i + 1))
                 {
                     DataRow dr = dr_arr[i];
-                    mvq.ImportRow(dr);
+                    BenExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)
@@ -816,7 +816,7 @@ namespace EvviZo
             }
         }
 
-        private void nak(SqlCommand sql_cmd, List<int> haken_no_array)
+        private void LoadEtcExamTable(SqlCommand sql_cmd, List<int> haken_no_array)
         {
             // リストが0件の場合は処理しない。
             if (haken_no_array.Count == 0)
@@ -842,13 +842,13 @@ namespace EvviZo
                 sql_cmd.CommandText = sb.ToString();
                 var dt_work = new DataTable();
                 dt_work.Load(sql_cmd.ExecuteReader());
-                myo = dt_work.Clone();
+                EtcExamTable = dt_work.Clone();
                 DataRow[] dr_arr = dt_work.Select(null, global::g.kk.ahbi());
                 int i1 = 0;
                 for (i1 = 0; i1 < dr_arr.Length; i1 = checked(i1 + 1))
                 {
                     DataRow dr = dr_arr[i1];
-                    myo.ImportRow(dr);
+                    EtcExamTable.ImportRow(dr);
                 }
             }
             catch (Exception ex)

@@ -17,28 +17,28 @@ namespace EvviZo
 			return LockCheckAnotherLock();
 		}
 
-		// FilariaExamEdit_Click, w9: the filaria exam's edit opens on its row of the pet's filaria
-		// exams (mvi), with the dialog's constructor for a saved exam
-		private void __n1df697c51d78b5ec8221f245(int p0)
+		// FilariaExamEdit_Click, EditFilaExam: the filaria exam's edit opens on its row of the pet's filaria
+		// exams (FilaExamTable), with the dialog's constructor for a saved exam
+		private void OpenFilaExamEdit(int p0)
 		{
-			System.Data.DataRow[] rows = mvi.Select(Texts.FilterFilaExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = FilaExamTable.Select(Texts.FilterFilaExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
-				using (DialogFilariaExamAdd dialog = new DialogFilariaExamAdd(mta.w, rows[0]))
+				using (DialogFilariaExamAdd dialog = new DialogFilariaExamAdd(CurrentKarte.w, rows[0]))
 				{
 					dialog.ShowDialog(this);
 				}
 			}
 		}
 
-		// l
-		private bool __n2c624232cdd221771294dfbb(string p0)
+		// AddKyoken
+		private bool HasKyokenOn(string p0)
 		{
-			return a((string)global::g.kk.anpq(), p0);
+			return HasConsultItemOn((string)global::g.kk.anpq(), p0);
 		}
 
 		// OnGraphRequested
-		private void __n2c624232cdd221771294dfbb(bool p0)
+		private void ShowGraphPanel(bool p0)
 		{
 			graphPanel.Visible = p0;
 		}
@@ -49,13 +49,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.__n46962826b2e1c7df519fc55d");
 		}
 
-		// wvt's delete is wuk's (FormConsultHistory2)
-		private void __n7902699be42c8a8e46fbbb45(int p0, string p1)
-		{
-			P(p0);
-		}
-
-		// a
+		// PrintBloodCertificate
 		private void __nef2d127de37b942baad06145(string p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.__nef2d127de37b942baad06145");
@@ -63,7 +57,7 @@ namespace EvviZo
 
 		// FilariaAddEdit_FormClosing: a heartworm record entered is saved on its consult day with the insert
 		// BuildFilariaSql makes; no piece writes an edit's changes, so an edit saves nothing (-1)
-		private int a(EvviZo.DialogFilariaAddEdit p0)
+		private int SaveFilariaEntry(EvviZo.DialogFilariaAddEdit p0)
 		{
 			if (!p0.m_is_registered)
 			{
@@ -72,10 +66,10 @@ namespace EvviZo
 			return AddConsultItem(p0.m_consult_date, (string)global::g.kk.anpv(), historyId => BuildFilariaSql(p0, historyId));
 		}
 
-		// NomiAddEdit_FormClosing, which bound to a(object) without it: a flea record
+		// NomiAddEdit_FormClosing, which bound to DispThumbnails(object) without it: a flea record
 		// entered is saved on its consult day with the insert BuildNomiSql makes; no piece writes
 		// an edit's changes
-		private void a(EvviZo.DialogNomiAddEdit p0)
+		private void SaveNomiEntry(EvviZo.DialogNomiAddEdit p0)
 		{
 			if (p0.is_registered)
 			{
@@ -84,31 +78,31 @@ namespace EvviZo
 		}
 
 		// KyokenAddEdit_FormClosing: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
-		private int a(EvviZo.DialogKyokenAddEdit p0)
+		private int SaveKyokenEntry(EvviZo.DialogKyokenAddEdit p0)
 		{
 			if (!p0.exb)
 			{
 				return -1;
 			}
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.SaveKyokenEntry");
 		}
 
-		// FilariaExamAdd_FormClosing: the filaria exam entered is saved on its day with the insert a(DialogFilariaExamAdd, int) builds
-		private int a(EvviZo.DialogFilariaExamAdd p0)
+		// FilariaExamAdd_FormClosing: the filaria exam entered is saved on its day with the insert BuildFilaExamSql builds
+		private int SaveFilaExamEntry(EvviZo.DialogFilariaExamAdd p0)
 		{
-			return AddConsultItem(p0.m_fila_exam_date, (string)global::g.kk.anqn(), historyId => a(p0, historyId) + (string)global::g.kk.yyi());
+			return AddConsultItem(p0.m_fila_exam_date, (string)global::g.kk.anqn(), historyId => BuildFilaExamSql(p0, historyId) + (string)global::g.kk.yyi());
 		}
 
-		// NekoExamAdd_FormClosing: the cat exam entered is saved on its day with the insert a(DialogNekoExamAdd, int) builds
-		private int a(EvviZo.DialogNekoExamAdd p0)
+		// NekoExamAdd_FormClosing: the cat exam entered is saved on its day with the insert BuildNekoExamSql builds
+		private int SaveNekoExamEntry(EvviZo.DialogNekoExamAdd p0)
 		{
-			return AddConsultItem(p0.neko_exam_date, (string)global::g.kk.anqj(), historyId => a(p0, historyId));
+			return AddConsultItem(p0.neko_exam_date, (string)global::g.kk.anqj(), historyId => BuildNekoExamSql(p0, historyId));
 		}
 
 		// NyoExamAddEdit_FormClosing
-		private int a(EvviZo.DialogNyoExamAddEdit p0)
+		private int SaveNyoExamEntry(EvviZo.DialogNyoExamAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.SaveNyoExamEntry");
 		}
 
 		// a
@@ -117,31 +111,24 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// a
-		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
+		// PrintBloodCertificate
+		private C1.C1Report.C1Report MakeBloodCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.MakeBloodCertificate");
 		}
 
-		// a, wq, nak: the urine or stool certificate
+		// PrintBenCertificate, PrintNyoCertificate, PrintNyoBenCertificate: the urine or stool certificate
 		// is printed with the printer, paper, orientation and colour its print setting chose, centred
 		// by the setting's margins (two copies when the duplicate is checked)
-		private void a(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
+		private void PrintCertificate(EvviZo.DialogPrintSettingCertiNyoBen p0, C1.C1Report.C1Report p1)
 		{
 			PrintCertificate(p1, p0.lbl_prt_name.Text, p0.name_papersize, p0.m_pp_kbn, p0.string_idx, p0.string_source, document => p0.GetReportMargins(document, p1), p0.cbx_print_dupe.Checked);
 		}
 
-		// wq: the urine exam's part of its certificate, which CreateHistoryReport
-		// (FormConsultHistory_a.cs) makes from the exam's row
-		private C1.C1Report.C1Report a(string p0, System.Data.DataRow p1)
+		// HandleFilaExamLink, HandleNekoExamLink, HandleNyoExamLink, HandleBenExamLink
+		private void PrintLabel(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
 		{
-			return CreateHistoryReport(p0, p1);
-		}
-
-		// v, G, H, r
-		private void a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1)
-		{
-			// The label print of the record (mxk), as the other records' dispatchers have it.
+			// The label print of the record (LabelLink), as the other records' dispatchers have it.
 			switch (p0)
 			{
 				case ConsultTypeEnum.Vac:
@@ -157,33 +144,33 @@ namespace EvviZo
 					printKyotuLabel(p1);
 					break;
 				case ConsultTypeEnum.FilaExam:
-					ww(p1);
+					PrintFilaExamLabel(p1);
 					break;
 				case ConsultTypeEnum.NekoExam:
-					wg(p1);
+					PrintNekoExamLabel(p1);
 					break;
 				case ConsultTypeEnum.NyoExam:
-					w7(p1);
+					PrintNyoExamLabel(p1);
 					break;
 				case ConsultTypeEnum.BenExam:
-					w8(p1);
+					PrintBenExamLabel(p1);
 					break;
 				default:
-					throw new NotSupportedException("FormConsultHistory.a");
+					throw new NotSupportedException("FormConsultHistory.PrintLabel");
 			}
 		}
 
-		// ќ.OnKensaDialogClosing: the blood exam's edit saved; no piece writes an edit's changes (without this
-		// member the call bound to a(object), the list reader a(object))
-		private void a(EvviZo.DialogKensaAddEdit p0)
+		// Accessors.OnKensaDialogClosing: the blood exam's edit saved; no piece writes an edit's changes (without this
+		// member the call bound to DispThumbnails(object))
+		private void SaveBloodExamEdit(EvviZo.DialogKensaAddEdit p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.SaveBloodExamEdit");
 		}
 
-		// nak
-		private int a(int p0, string p1)
+		// MoveToImageFolder
+		private int GetNextImageId(int p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.GetNextImageId");
 		}
 
 		// ProcessBloodExamHistory
@@ -198,9 +185,9 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// a, wq: the blood exam's report goes to the print
+		// PrintBloodCertificate, PrintBloodHistoryCertificate: the blood exam's report goes to the print
 		// setting's preview when it asked for one (m_isPreview), else to its printer
-		private void a(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
+		private void PrintCertificate(EvviZo.DialogPrintSettingBloodCerti p0, C1.C1Report.C1Report p1)
 		{
 			if (p0.m_isPreview)
 			{
@@ -212,7 +199,7 @@ namespace EvviZo
 
 		/// <summary>
 		/// Prints a certificate's report as the karte prints the certificates (see
-		/// a(FormPrintSettingCertificate, ...)): on the printer, paper, tray, orientation and colour
+		/// PrintCertificate(FormPrintSettingCertificate, ...)): on the printer, paper, tray, orientation and colour
 		/// chosen, with the margins the print setting gives for the page; a failure is told in a message.
 		/// </summary>
 		private void PrintCertificate(C1.C1Report.C1Report report, string printer, string paper, string source, string landscape, string color, Func<System.Drawing.Printing.PrintDocument, System.Drawing.Printing.Margins> margins, bool duplicate)
@@ -248,30 +235,16 @@ namespace EvviZo
 			}
 		}
 
-		// a, wq
+		// MakeBenCertificate, MakeNyoCertificate
 		private void a(C1.C1Report.C1Report p0, string p1, EvviZo.DialogPrintSettingCertiNyoBen p2)
 		{
 			throw new NotSupportedException("FormConsultHistory.a");
 		}
 
-		// w9, wx, wF, wb: the record's check before its links' jobs, which
-		// CheckRequestState holds
-		private bool a(EvviZo.FormConsultHistory.ConsultTypeEnum p0, int p1, ref string p2)
+		// PrintBloodCertificate
+		private C1.C1Report.C1Report MakeBloodCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
 		{
-			return CheckRequestState(p0, p1, ref p2);
-		}
-
-		// SaveSpec: the consult's fee items go onto the spec (its id, its number, the fee or
-		// set chosen) within SaveSpec's transaction, as SaveConsultHistory writes them
-		private void a(System.Data.SqlClient.SqlCommand p0, int p1, int p2, int p3)
-		{
-			SaveConsultHistory(p0, p1, p2, p3);
-		}
-
-		// a
-		private C1.C1Report.C1Report a(string p0, EvviZo.DialogPrintSettingBloodCerti p1, int p2, int p3)
-		{
-			throw new NotSupportedException("FormConsultHistory.a");
+			throw new NotSupportedException("FormConsultHistory.MakeBloodCertificate");
 		}
 
 		// BindEntireImage
@@ -310,19 +283,19 @@ namespace EvviZo
 		{
 			if (p0 == "fila_exam")
 			{
-				return v(p1);
+				return HasFilaExamOn(p1);
 			}
 			if (p0 == "neko_exam")
 			{
-				return G(p1);
+				return HasNekoExamOn(p1);
 			}
 			if (p0 == "nyo_exam")
 			{
-				return a((string)global::g.kk.anqg(), p1);
+				return HasConsultItemOn((string)global::g.kk.anqg(), p1);
 			}
 			if (p0 == "ben_exam")
 			{
-				return a((string)global::g.kk.anqd(), p1);
+				return HasConsultItemOn((string)global::g.kk.anqd(), p1);
 			}
 			return false;
 		}
@@ -390,7 +363,7 @@ namespace EvviZo
 		// FormClosed_add_NewNomi, FormClosed_Chushi_AdviceSave
 		private bool CheckSelectedDate(string p0)
 		{
-			return K(p0);
+			return EnsureConsultHistory(p0);
 		}
 
 		// UpdateVitalCommand
@@ -411,7 +384,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ClearImageSelection");
 		}
 
-		// mzz_ItemClicked
+		// ImagePaneMenu_ItemClicked
 		private void copyPic(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.copyPic");
@@ -427,7 +400,7 @@ namespace EvviZo
 				adapter.Fill(table);
 			}
 			System.Data.DataRow row = table.Rows[0];
-			frm_vac_edit = new EvviZo.DialogVaccineAddEdit(mta, row, Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ajkr()]), global::w.ac.pf, false) == 0);
+			frm_vac_edit = new EvviZo.DialogVaccineAddEdit(CurrentKarte, row, Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(row[(string)global::g.kk.ajkr()]), global::w.ac.pf, false) == 0);
 			frm_vac_edit.ShowDialog(this);
 		}
 
@@ -450,10 +423,10 @@ namespace EvviZo
 		}
 
 		// DialogBenExamAddEdit_Closing: the stool exam just saved gets its certificate's print setting, as its record's
-		// link offers it (we)
+		// link offers it (OpenBenExamCertificateSetting)
 		private void displayBenCurrent(int p0)
 		{
-			we(p0);
+			OpenBenExamCertificateSetting(p0);
 		}
 
 		// confLock, selectchange_db
@@ -462,22 +435,22 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.DispRegDatetime");
 		}
 
-		// yf's copy OnWebBrowserElementClick: the filaria's links go to its dispatcher K
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the filaria's links go to its dispatcher HandleFilariaLink
 		private void ExecuteCeiteDisp(string p0, int p1)
 		{
-			K(p0, p1);
+			HandleFilariaLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the urine exam's links go to its dispatcher H
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the urine exam's links go to its dispatcher HandleNyoExamLink
 		private void ExecuteCreateXray(string p0, int p1)
 		{
-			H(p0, p1);
+			HandleNyoExamLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the flea's links go to its dispatcher s
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the flea's links go to its dispatcher HandleNomiLink
 		private void ExecuteHoukaDisp(string p0, int p1)
 		{
-			s(p0, p1);
+			HandleNomiLink(p0, p1);
 		}
 
 		// exportMemoMainLogic: the record of the kind is deleted and taken off its consult's items
@@ -487,22 +460,22 @@ namespace EvviZo
 			RemoveHistoryItem(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the vaccine's links go to its dispatcher q
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the vaccine's links go to its dispatcher HandleVaccineLink
 		private void ExecutePlanDisp(string p0, int p1)
 		{
-			q(p0, p1);
+			HandleVaccineLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the rabies's links go to its dispatcher d
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the rabies's links go to its dispatcher HandleKyokenLink
 		private void ExecuteSaison(string p0, int p1)
 		{
-			d(p0, p1);
+			HandleKyokenLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the stool exam's links go to its dispatcher r
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the stool exam's links go to its dispatcher HandleBenExamLink
 		private void ExecuteWebKarte(string p0, int p1)
 		{
-			r(p0, p1);
+			HandleBenExamLink(p0, p1);
 		}
 
 		// IsExistConsultHistory
@@ -518,16 +491,16 @@ namespace EvviZo
 		}
 
 		// exportConsultCertificate, exportMemo_VaccineV2, exportConsultCertificateFilaria, exportMemoFilaria, exportConsultCertificateNomi, exportMemoNomi, exportConsultCertificateKyoken, exportMemoKyoken, exportMemoMainLogic: where the exams' links draw the karte
-		// again (wsh), the prevention records' do
+		// again (RefreshConsultDay), the prevention records' do
 		private void focusSearchText()
 		{
-			wsh();
+			RefreshConsultDay();
 		}
 
-		// Y, NekoExamAdd_FormClosing
-		private bool G(string p0)
+		// AddNekoExam, NekoExamAdd_FormClosing
+		private bool HasNekoExamOn(string p0)
 		{
-			return a((string)global::g.kk.anqj(), p0);
+			return HasConsultItemOn((string)global::g.kk.anqj(), p0);
 		}
 
 		// FormClosed_Chushi_AdviceSave
@@ -577,10 +550,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.getImageDataFromByte");
 		}
 
-		// wq
-		private C1.C1Report.C1Report gq(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
+		// PrintBloodHistoryCertificate
+		private C1.C1Report.C1Report MakeBloodHistoryCertificate(string p0, EvviZo.DialogPrintSettingBloodCerti p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.gq");
+			throw new NotSupportedException("FormConsultHistory.MakeBloodHistoryCertificate");
 		}
 
 		// OnClickMenuItem
@@ -589,7 +562,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.HistoryDisp");
 		}
 
-		// wuz
+		// DispatchCommentLink
 		private void i(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.i");
@@ -628,11 +601,11 @@ namespace EvviZo
 		// FormClosed_add_NewNomi
 		private bool isExistNomi(string p0)
 		{
-			return wuw(p0);
+			return HasNomiOn(p0);
 		}
 
-		// Z, I, Y, n
-		private bool K(string p0)
+		// AddBloodExam, AddFilaExam, AddNekoExam, AddNyoExam
+		private bool EnsureConsultHistory(string p0)
 		{
 			try
 			{
@@ -667,7 +640,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.LockDispose");
 		}
 
-		// wuk
+		// DispatchBloodExamLink
 		private void m(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.m");
@@ -685,46 +658,40 @@ namespace EvviZo
 			return CreateHistoryReport(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the cat exam's links go to its dispatcher G
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the cat exam's links go to its dispatcher HandleNekoExamLink
 		private void MovejpgPageScroll(string p0, int p1)
 		{
-			G(p0, p1);
+			HandleNekoExamLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the filaria exam's links go to its dispatcher v
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the filaria exam's links go to its dispatcher HandleFilaExamLink
 		private void MovejpgPageScrollEx(string p0, int p1)
 		{
-			v(p0, p1);
+			HandleFilaExamLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the comment's links go to its dispatcher t
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the comment's links go to its dispatcher HandleCommentLink
 		private void MoveWebPageScroll(string p0, int p1)
 		{
-			t(p0, p1);
+			HandleCommentLink(p0, p1);
 		}
 
-		// yf's copy OnWebBrowserElementClick: the SOAP's links go to its dispatcher y
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the SOAP's links go to its dispatcher HandleSoapLink
 		private void MovewebPageScrollEx(string p0, int p1)
 		{
-			y(p0, p1);
+			HandleSoapLink(p0, p1);
 		}
 
-		// a
+		// ShowThumbnail
 		private void nak(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.nak");
 		}
 
-		// nak
-		private C1.C1Report.C1Report nak(string p0, EvviZo.DialogPrintSettingCertiNyoBen p1)
+		// BuildPreventionHtml
+		private string BuildNomiBlocks(System.Collections.Generic.List<int> p0, string p1)
 		{
-			return MakeExamDataReport(p0, p1);
-		}
-
-		// nak
-		private string nak(System.Collections.Generic.List<int> p0, string p1)
-		{
-			throw new NotSupportedException("FormConsultHistory.nak");
+			throw new NotSupportedException("FormConsultHistory.BuildNomiBlocks");
 		}
 
 		// OnResize1
@@ -745,10 +712,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.NotEditingDataGridViewChangeProcess");
 		}
 
-		// benExamItem_Click, wv
-		private void O(int p0)
+		// benExamItem_Click, EditBenExam
+		private void OpenBenExamEdit(int p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.O");
+			throw new NotSupportedException("FormConsultHistory.OpenBenExamEdit");
 		}
 
 		// CallCommand
@@ -775,16 +742,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.printMainLogic");
 		}
 
-		// wvt's edit is wuk's (FormConsultHistory2)
-		private void Q(int p0, string p1)
-		{
-			c(p0, p1);
-		}
-
-		// exportMemoMainLogic: a record changed meanwhile: the karte is drawn again (wsh)
+		// exportMemoMainLogic: a record changed meanwhile: the karte is drawn again (RefreshConsultDay)
 		private void refreshList()
 		{
-			wsh();
+			RefreshConsultDay();
 		}
 
 		// createVaccinePrintHtml, createFilariaPrintHtml, createNomiPrintHtml, createKyotuPrintHtml
@@ -803,10 +764,10 @@ namespace EvviZo
 		private object RetrieveExaminationEvent()
 		{
 			// The blood exam's edit takes the day shown, as KensaEdit_Click gives it.
-			return wqv();
+			return GetShownConsultDate();
 		}
 
-		// mzz_ItemClicked
+		// ImagePaneMenu_ItemClicked
 		private void returnMail(EvviZo.UserCtrlImagePane p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.returnMail");
@@ -842,14 +803,14 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.ShowHistory");
 		}
 
-		// wW: the urine exam's edit opens on its row of the pet's urine exams (mvm), with the
+		// EditNyoExam: the urine exam's edit opens on its row of the pet's urine exams (NyoExamTable), with the
 		// dialog's constructor for a saved exam
-		private void T(int p0)
+		private void OpenNyoExamEdit(int p0)
 		{
-			System.Data.DataRow[] rows = mvm.Select(Texts.FilterNyoExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = NyoExamTable.Select(Texts.FilterNyoExam + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
-				using (DialogNyoExamAddEdit dialog = new DialogNyoExamAddEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]), mvn, rows[0]))
+				using (DialogNyoExamAddEdit dialog = new DialogNyoExamAddEdit(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]), NyoExamItems, rows[0]))
 				{
 					dialog.ShowDialog(this);
 				}
@@ -857,15 +818,15 @@ namespace EvviZo
 		}
 
 		// frm_item_va_FormClosed, frm_selectday_va_FormClosed, DropDownVaccine_FormClosed
-		private void U(string p0)
+		private void OpenVaccineAdd(string p0)
 		{
-			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(mta, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
+			DialogVaccineAddEdit dialog = new DialogVaccineAddEdit(CurrentKarte, global::w.ac.VAC_TYPE1_NAME, p0, new string[] { global::w.ac.VAC_TYPE1_NAME, global::w.ac.VAC_TYPE2_NAME }, true, false, DialogVaccineAddEdit.DispMode.Vac);
 			dialog.ShowDialog(this);
 		}
 
-		// wvt, wuk: the blood exam's certificate print setting for the record, as the other
-		// exams' links open theirs (wQ, we)
-		private void u(int p0)
+		// HandleBloodExamLink, DispatchBloodExamLink: the blood exam's certificate print setting for the record, as the other
+		// exams' links open theirs (OpenNyoExamCertificateSetting, OpenBenExamCertificateSetting)
+		private void OpenBloodExamCertificateSetting(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
@@ -882,10 +843,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.updateESpecCommand");
 		}
 
-		// yf's copy OnWebBrowserElementClick: the blood exam's links go to its dispatcher wvt
+		// HeadingLink_Click's copy OnWebBrowserElementClick: the blood exam's links go to its dispatcher HandleBloodExamLink
 		private void UpdateImageJpgLoad(string p0, int p1, object p2)
 		{
-			wvt(p0, p1, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p2));
+			HandleBloodExamLink(p0, p1, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p2));
 		}
 
 		// exportMemoMainLogic,
@@ -900,10 +861,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.upDateSpecCommand");
 		}
 
-		// I, FilariaExamAdd_FormClosing
-		private bool v(string p0)
+		// AddFilaExam, FilariaExamAdd_FormClosing
+		private bool HasFilaExamOn(string p0)
 		{
-			return a((string)global::g.kk.anqn(), p0);
+			return HasConsultItemOn((string)global::g.kk.anqn(), p0);
 		}
 
 		// PicBox_DoubleClick
@@ -912,10 +873,10 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.View_Voice");
 		}
 
-		// NekoExamEdit_Click, wF
-		private void W(System.Data.DataRow p0)
+		// NekoExamEdit_Click, EditNekoExam
+		private void OpenNekoExamEdit(System.Data.DataRow p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.W");
+			throw new NotSupportedException("FormConsultHistory.OpenNekoExamEdit");
 		}
 
 		// w3
@@ -930,39 +891,20 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.w1cc");
 		}
 
-		// r's link is wvi's
-		private void w5(int p0)
-		{
-			wG(p0);
-		}
-
-		// v's link is wva's
-		private void w6(int p0)
-		{
-			wx(p0);
-		}
-
-		// KyokenAddEdit_FormClosing, KyokenShow_Click: the rabies record's certificate print setting, as its
-		// record's link opens it (wE)
-		private void wA(int p0)
-		{
-			vaccineCertificateSettingToolStripMenuItem2(p0);
-		}
-
-		// v, FilariaExamAdd_FormClosing, wva
-		private void wa(int p0)
+		// HandleFilaExamLink, FilariaExamAdd_FormClosing, DispatchFilaExamLink
+		private void OpenFilaExamCertificateSetting(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
-			// The pet's filaria exams are read again (x), then the certificate opens for the exam.
+			// The pet's filaria exams are read again (LoadFilaExamTable), then the certificate opens for the exam.
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{
 				connection.Open();
-				x(connection.CreateCommand());
+				LoadFilaExamTable(connection.CreateCommand());
 			}
-			System.Data.DataRow[] rows = mvi.Select((string)global::g.kk.anqv() + " = " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = FilaExamTable.Select((string)global::g.kk.anqv() + " = " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
 				object printType = rows[0][(string)global::g.kk.aher()];
@@ -971,73 +913,37 @@ namespace EvviZo
 			}
 		}
 
-		// H's link is wvg's
-		private void wB(int p0)
-		{
-			wh(p0);
-		}
-
-		// d's link is createKyotuPrint's
-		private void wC(int p0)
-		{
-			exportMemoKyoken(p0);
-		}
-
-		// wvt: the blood exam's link (mxk) goes where the other exams' go (ww, wg, w7, w8)
-		private void wD(int p0)
+		// HandleBloodExamLink: the blood exam's link (LabelLink) goes where the other exams' go (PrintFilaExamLabel, PrintNekoExamLabel, PrintNyoExamLabel, PrintBenExamLabel)
+		private void PrintBloodExamLabel(int p0)
 		{
 			wvk((string)global::g.kk.anqq(), p0);
 		}
 
-		// d's link is createKyotuPrint's
-		private void wE(int p0)
-		{
-			vaccineCertificateSettingToolStripMenuItem2(p0);
-		}
-
-		// d's link is createKyotuPrint's
-		private void wf(int p0)
-		{
-			exportConsultCertificateKyoken(p0);
-		}
-
-		// q's link is createVaccinePrint's
-		private void wH(int p0)
-		{
-			vaccineCertificateSettingToolStripMenuItem1(p0);
-		}
-
-		// K's link is createFilariaPrint's
-		private void wI(int p0)
-		{
-			exportConsultCertificateFilaria(p0);
-		}
-
-		// y: the SOAP's edit opens on its row of the day's SOAPs (myl, as wl finds it) and the
+		// HandleSoapLink: the SOAP's edit opens on its row of the day's SOAPs (SoapTable, as DeleteSoap finds it) and the
 		// day is read again once it is saved, as the SOAP entry does
-		private void wi(int p0)
+		private void EditSoap(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
-			System.Data.DataRow[] rows = myl.Select((string)global::g.kk.anox() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
+			System.Data.DataRow[] rows = SoapTable.Select((string)global::g.kk.anox() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(p0));
 			if (rows.Length > 0)
 			{
 				DialogEkarteSOAPAddEdit dialog = new DialogEkarteSOAPAddEdit(rows[0]);
 				if (dialog.ShowDialog(this) == DialogResult.OK)
 				{
-					F(mta.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
+					ShowConsultDay(CurrentKarte.w, Microsoft.VisualBasic.CompilerServices.Conversions.ToString(rows[0][(string)global::g.kk.ahbi()]));
 				}
 			}
 		}
 
-		// vaccineCertificateSettingToolStripMenuItem2, exportConsultCertificateKyoken: the pet's rabies records are read again (W), as the vaccines'
+		// vaccineCertificateSettingToolStripMenuItem2, exportConsultCertificateKyoken: the pet's rabies records are read again (LoadKyokenTable), as the vaccines'
 		// are (LoadVaccineHistory)
 		private void willShowKyotuData()
 		{
-			mvc.Clear();
-			ReadKarteTable(W);
+			KyokenTable.Clear();
+			ReadKarteTable(LoadKyokenTable);
 		}
 
 		// exportConsultCertificateNomi: the pet's flea records are read again
@@ -1046,51 +952,21 @@ namespace EvviZo
 			LoadNomiHistory();
 		}
 
-		// K's link is createFilariaPrint's
-		private void wK(int p0)
-		{
-			filariaCertificateSettingToolStripMenuItem(p0);
-		}
-
-		// s's link is createNomiPrint's
-		private void wk(int p0)
-		{
-			exportMemoNomi(p0);
-		}
-
-		// H's link is wvg's
-		private void wL(int p0)
-		{
-			wW(p0);
-		}
-
-		// t: the comment's edit, after the record's check its delete makes (l, FormConsultHistory2)
-		private void wm(int p0)
+		// HandleCommentLink: the comment's edit, after the record's check its delete makes (DeleteComment, FormConsultHistory2)
+		private void EditComment(int p0)
 		{
 			if (!global::w.EtcFunction.CheckLicense(true))
 			{
 				return;
 			}
 			string message = "";
-			if (!a(ConsultTypeEnum.MedicalMemo, p0, ref message))
+			if (!CheckRequestState(ConsultTypeEnum.MedicalMemo, p0, ref message))
 			{
 				MessageBox.Show(message, (string)global::g.kk.aoex(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-				wsh();
+				RefreshConsultDay();
 				return;
 			}
 			EditConsultComment(p0);
-		}
-
-		// s's link is createNomiPrint's
-		private void wn(int p0)
-		{
-			exportConsultCertificateNomi(p0);
-		}
-
-		// G's link is wvd's
-		private void wO(int p0)
-		{
-			wb(p0);
 		}
 
 		// z
@@ -1103,18 +979,6 @@ namespace EvviZo
 		private void WorksheetScrollLast()
 		{
 			throw new NotSupportedException("FormConsultHistory.WorksheetScrollLast");
-		}
-
-		// t's delete is wuz's (FormConsultHistory2)
-		private void wP(int p0)
-		{
-			l(p0);
-		}
-
-		// q's link is createVaccinePrint's
-		private void wp(int p0)
-		{
-			exportConsultCertificate(p0);
 		}
 
 		// RunCommand
@@ -1148,18 +1012,18 @@ namespace EvviZo
 		}
 
 		// EditVitalSign
-		private string wq(EvviZo.DataSet_Vital p0)
+		private string BuildVitalUpdateSql(EvviZo.DataSet_Vital p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wq");
+			throw new NotSupportedException("FormConsultHistory.BuildVitalUpdateSql");
 		}
 
-		// a
+		// ShowThumbnail
 		private void wq(System.Data.DataRow p0, EvviZo.FormConsultHistory.ThumbnailFrame p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// a
+		// MakeBenCertificate
 		private C1.C1Report.C1Report wq(string p0, System.Data.DataRow p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wq");
@@ -1171,22 +1035,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wq");
 		}
 
-		// nak
-		private string wq(System.Collections.Generic.List<int> p0, string p1)
+		// BuildPreventionHtml
+		private string BuildFilariaBlocks(System.Collections.Generic.List<int> p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.wq");
+			throw new NotSupportedException("FormConsultHistory.BuildFilariaBlocks");
 		}
 
-		// wx, wb, wh, wG: the memo of a record, as exportMemoMainLogic puts it out for the same keys
-		private void wq(string p0, string p1, int p2)
+		// EditFilaExam: the pet's filaria exams are read again (LoadFilaExamTable)
+		private void ReloadFilaExamTable()
 		{
-			exportMemoMainLogic(p0, p1, p2);
-		}
-
-		// w9: the pet's filaria exams are read again (x)
-		private void wqd()
-		{
-			ReadKarteTable(x);
+			ReadKarteTable(LoadFilaExamTable);
 		}
 
 		// RunCommand
@@ -1195,29 +1053,29 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wqg");
 		}
 
-		// wc, wF: the pet's cat exams are read again (c)
-		private void wqi()
+		// OpenNekoExamCertificateSetting, EditNekoExam: the pet's cat exams are read again (LoadNekoExamTable)
+		private void ReloadNekoExamTable()
 		{
-			ReadKarteTable(c);
+			ReadKarteTable(LoadNekoExamTable);
 		}
 
 		// DialogConsultComment_FormClosing, FilariaExamAdd_FormClosing, NekoExamAdd_FormClosing
-		private void wqk()
+		private void RefreshConsultDay()
 		{
-			// The day shown is read again, as the exam entries do after a save (F).
-			ShowConsultDay(wqv());
+			// The day shown is read again, as the exam entries do after a save (ShowConsultDay).
+			ShowConsultDay(GetShownConsultDate());
 		}
 
-		// wW: the pet's urine exams are read again (gq)
-		private void wqo()
+		// EditNyoExam: the pet's urine exams are read again (LoadNyoExamTable)
+		private void ReloadNyoExamTable()
 		{
-			ReadKarteTable(gq);
+			ReadKarteTable(LoadNyoExamTable);
 		}
 
-		// wv: the pet's stool exams are read again (F)
-		private void wqq()
+		// EditBenExam: the pet's stool exams are read again (LoadBenExamTable)
+		private void ReloadBenExamTable()
 		{
-			ReadKarteTable(F);
+			ReadKarteTable(LoadBenExamTable);
 		}
 
 		// Reads one of the karte's tables (the pet's records of a kind) with its reader on a connection
@@ -1231,8 +1089,8 @@ namespace EvviZo
 			}
 		}
 
-		// yH, EditConsultComment, OpenNomiEdit, KensaEdit_Click
-		private string wqv()
+		// HistoryButton10_Click, EditConsultComment, OpenNomiEdit, KensaEdit_Click
+		private string GetShownConsultDate()
 		{
 			return ekarteConsultDateLabel.Text;
 		}
@@ -1241,12 +1099,6 @@ namespace EvviZo
 		private void wqw()
 		{
 			throw new NotSupportedException("FormConsultHistory.wqw");
-		}
-
-		// v's link is wva's
-		private void wR(int p0)
-		{
-			w9(p0);
 		}
 
 		// ReloadBloodExamHistory
@@ -1267,34 +1119,14 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wse");
 		}
 
-		// VitalEdit_Click, w9 and its siblings, EditVitalSign and its siblings: the karte is drawn again with the day
-		// shown read again (wqk)
-		private void wsh()
-		{
-			wqk();
-		}
-
-		// ShowVaccineCertificate: the pet's vaccines are read again (LoadVaccineHistory), as the certificate's
-		// setting reads them (vaccineCertificateSettingToolStripMenuItem1)
-		private void wsm()
-		{
-			LoadVaccineHistory();
-		}
-
 		// RunCommand
 		private void wso()
 		{
 			throw new NotSupportedException("FormConsultHistory.wso");
 		}
 
-		// G's link is wvd's
-		private void wT(int p0)
-		{
-			wF(p0);
-		}
-
-		// p, wth
-		private void wtf()
+		// ShowAttachmentsOfKind, ShowAllAttachments
+		private void ClearImagePageLabels()
 		{
 			// The attachment list starts again from no page.
 			ekarteImgDataPageCurLabel.Text = "";
@@ -1303,14 +1135,7 @@ namespace EvviZo
 			imageDataPageCountLabel.Text = "";
 		}
 
-		// p, wth
-		private void wtj()
-		{
-			// A list still being read is stopped first.
-			StopLoadThread();
-		}
-
-		// yn,
+		// BSetSickName_Click,
 		private void wtk()
 		{
 			throw new NotSupportedException("FormConsultHistory.wtk");
@@ -1322,19 +1147,13 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wtu");
 		}
 
-		// r's link is wvi's
-		private void wU(int p0)
-		{
-			wv(p0);
-		}
-
 		// __n6b86b273ff34fce19d6b804e
 		private void wu(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wu");
 		}
 
-		// ќ.OnKensaDialogClosing
+		// Accessors.OnKensaDialogClosing
 		private bool wug(int p0, string p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wug");
@@ -1346,34 +1165,34 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wuh");
 		}
 
-		// ќ.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert a(DialogKensaAddEdit, int) builds
-		private int wum(EvviZo.DialogKensaAddEdit p0)
+		// Accessors.OnKensaDialogClosing: the blood exam entered is saved on its day with the insert BuildBloodExamSql builds
+		private int SaveBloodExamEntry(EvviZo.DialogKensaAddEdit p0)
 		{
-			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => a(p0, historyId));
+			return AddConsultItem(p0.kensadata.kensa_date, (string)global::g.kk.anqq(), historyId => BuildBloodExamSql(p0, historyId));
 		}
 
-		// p
-		private System.Collections.Generic.IEnumerable<object> wup(string p0)
+		// ShowAttachmentsOfKind
+		private System.Collections.Generic.IEnumerable<object> GetAttachmentsOfKind(string p0)
 		{
-			throw new NotSupportedException("FormConsultHistory.wup");
+			throw new NotSupportedException("FormConsultHistory.GetAttachmentsOfKind");
 		}
 
-		// a
-		private string wuu(int p0, string p1)
+		// BuildVaccineBlocks
+		private string BuildVaccineBlock(int p0, string p1)
 		{
-			throw new NotSupportedException("FormConsultHistory.wuu");
+			throw new NotSupportedException("FormConsultHistory.BuildVaccineBlock");
 		}
 
-		// __n4b227777d4dd1fc61c6f884f, frm_item_fila_FormClosed, frm_selectday_fi_FormClosed
-		private bool wuv(string p0)
+		// AddFilaria, frm_item_fila_FormClosed, frm_selectday_fi_FormClosed
+		private bool HasFilariaOn(string p0)
 		{
-			return a((string)global::g.kk.anpv(), p0);
+			return HasConsultItemOn((string)global::g.kk.anpv(), p0);
 		}
 
-		// i
-		private bool wuw(string p0)
+		// AddNomi
+		private bool HasNomiOn(string p0)
 		{
-			return a((string)global::g.kk.anpt(), p0);
+			return HasConsultItemOn((string)global::g.kk.anpt(), p0);
 		}
 
 		// w3
@@ -1382,22 +1201,16 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wV");
 		}
 
-		// ww, wg, w7, w8
+		// PrintFilaExamLabel, PrintNekoExamLabel, PrintNyoExamLabel, PrintBenExamLabel
 		private void wvk(string p0, int p1)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvk");
 		}
 
-		// nak
+		// BuildPreventionHtml
 		private string wvn(int p0)
 		{
 			throw new NotSupportedException("FormConsultHistory.wvn");
-		}
-
-		// BuildSteroidHtml, nak: the vaccines' ids in the order getVvpCode reads them
-		private System.Collections.Generic.List<int> wvw(System.Collections.Generic.List<int> p0)
-		{
-			return getVvpCode(p0);
 		}
 
 		// w3
@@ -1406,39 +1219,8 @@ namespace EvviZo
 			throw new NotSupportedException("FormConsultHistory.wvx");
 		}
 
-		// BuildSteroidHtml, nak: the heartworm records' ids in the order getPhpCode reads them
-		private System.Collections.Generic.List<int> wvy(System.Collections.Generic.List<int> p0)
-		{
-			return getPhpCode(p0);
-		}
-
-		// ќ.OnKensaDialogClosing: the blood exam just saved gets its certificate's print setting (u), as
-		// the other exams' entries open theirs after saving (wa, wc, wQ)
-		private void wwe(int p0, int p1)
-		{
-			u(p0);
-		}
-
-		// K's link is createFilariaPrint's
-		private void wY(int p0)
-		{
-			exportMemoFilaria(p0);
-		}
-
-		// q's link is createVaccinePrint's
-		private void wZ(int p0)
-		{
-			exportMemo_VaccineV2(p0);
-		}
-
-		// BuildSteroidHtml, nak: the flea records' ids in the order getPinCode reads them
-		private System.Collections.Generic.List<int> x(System.Collections.Generic.List<int> p0)
-		{
-			return getPinCode(p0);
-		}
-
-		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as K does
-		private int x(string p0)
+		// FindHistoryId: the pet gets a consult on the day and its id (GetHistoryId makes it), as EnsureConsultHistory does
+		private int GetHistoryId(string p0)
 		{
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1))
 			{

@@ -28,17 +28,17 @@ namespace EvviZo
 			{
 				// A missing template row or column leaves the template empty instead of failing.
 				// The error is recorded and then cleared.
-				text = Conversions.ToString(this.mzl.Rows[0]["MAIN_COMMENT"]);
+				text = Conversions.ToString(this.TemplateTable.Rows[0]["MAIN_COMMENT"]);
 			}
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			text = wvf(text);
-			// The list is reordered by wut before rendering, so the output order follows wut and
+			text = CleanTemplate(text);
+			// The list is reordered by OrderBloodExamIds before rendering, so the output order follows OrderBloodExamIds and
 			// not the caller's list.
-			list = wut(list);
+			list = OrderBloodExamIds(list);
 			int num = 0;
 			int num2 = list.Count - 1;
 			int num3 = num;
@@ -64,7 +64,7 @@ namespace EvviZo
 		{
 			// Only the first matching row is used. No match contributes an empty string to the
 			// list output.
-			DataRow[] array = this.mwa.Select("HOSP_NO = " + Conversions.ToString(nSeq));
+			DataRow[] array = this.BloodExamTable.Select("HOSP_NO = " + Conversions.ToString(nSeq));
 			string result;
 			if (array.Length == 0)
 			{
@@ -86,11 +86,11 @@ namespace EvviZo
 				sTemplate = sTemplate.Replace("<TREATMENT>", text);
 				if (bArrange)
 				{
-					this.a(ref sTemplate);
+					this.RemoveHeadingBlocks(ref sTemplate);
 				}
 				else
 				{
-					this.wq(ref sTemplate, this.mxo, nSeq);
+					this.TagHeadingLinks(ref sTemplate, this.BloodExamKind, nSeq);
 				}
 				result = sTemplate;
 			}
@@ -130,11 +130,11 @@ namespace EvviZo
 					DataRow dataRow = dataTable.Rows[0];
 					if (Conversions.ToBoolean(dataRow["PART_NOW"]))
 					{
-						empty = this.c(nHospNo, dataRow);
+						empty = this.BuildFilaExamValuesHtml(nHospNo, dataRow);
 					}
 					else
 					{
-						empty = this.x(nHospNo, dataRow);
+						empty = this.BuildFilaExamItemsHtml(nHospNo, dataRow);
 					}
 				}
 				finally
@@ -146,7 +146,7 @@ namespace EvviZo
 				}
 				if (bArrange)
 				{
-					this.a(ref empty);
+					this.RemoveHeadingBlocks(ref empty);
 				}
 				result = empty;
 			}
@@ -160,7 +160,7 @@ namespace EvviZo
 
 		private string BuildCautionHtml(int nHospNo, bool bArrange)
 		{
-			DataRow[] array = this.mvk.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.NekoExamTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -171,14 +171,14 @@ namespace EvviZo
 				string text = "";
 				try
 				{
-					text = Conversions.ToString(this.mzl.Rows[0]["CAUTION"]);
+					text = Conversions.ToString(this.TemplateTable.Rows[0]["CAUTION"]);
 				}
 				catch (Exception ex)
 				{
 					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				DataRow dataRow = array[0];
 				string text2 = "";
 				string text2_ = "";
@@ -222,11 +222,11 @@ namespace EvviZo
 				text = text.Replace("<AFTER_TREAT_DAY_CNT>", text2_2);
 				if (bArrange)
 				{
-					this.a(ref text);
+					this.RemoveHeadingBlocks(ref text);
 				}
 				else
 				{
-					this.wq(ref text, this.mxq, nHospNo);
+					this.TagHeadingLinks(ref text, this.NekoExamKind, nHospNo);
 				}
 				result = text;
 			}
@@ -239,14 +239,14 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				text = Conversions.ToString(this.mzl.Rows[0]["CAUTION"]);
+				text = Conversions.ToString(this.TemplateTable.Rows[0]["CAUTION"]);
 			}
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			text = wvf(text);
+			text = CleanTemplate(text);
 			int num = 0;
 			int num2 = list.Count - 1;
 			int num3 = num;
@@ -259,7 +259,7 @@ namespace EvviZo
 					break;
 				}
 				int num6 = list[num3];
-				stringBuilder.Append(this.BuildExamHtml(num6, this.mxr, text, bArrange));
+				stringBuilder.Append(this.BuildExamHtml(num6, this.NyoExamKind, text, bArrange));
 				num3++;
 			}
 			string result = stringBuilder.ToString();
@@ -272,14 +272,14 @@ namespace EvviZo
 			string text = "";
 			try
 			{
-				text = Conversions.ToString(this.mzl.Rows[0]["CAUTION"]);
+				text = Conversions.ToString(this.TemplateTable.Rows[0]["CAUTION"]);
 			}
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
 				ProjectData.ClearProjectError();
 			}
-			text = wvf(text);
+			text = CleanTemplate(text);
 			int num = 0;
 			int num2 = list.Count - 1;
 			int num3 = num;
@@ -292,7 +292,7 @@ namespace EvviZo
 					break;
 				}
 				int num6 = list[num3];
-				stringBuilder.Append(this.BuildExamHtml(num6, this.mxs, text, bArrange));
+				stringBuilder.Append(this.BuildExamHtml(num6, this.BenExamKind, text, bArrange));
 				num3++;
 			}
 			string result = stringBuilder.ToString();
@@ -311,57 +311,57 @@ namespace EvviZo
 				string text = "";
 				try
 				{
-					text = Conversions.ToString(this.mzl.Rows[0]["ETC"]);
+					text = Conversions.ToString(this.TemplateTable.Rows[0]["ETC"]);
 				}
 				catch (Exception ex)
 				{
 					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				DataRow dataRow = dataTable.Rows[0];
 				// Each symptom whose flag is false is passed to a together with its label. A
 				// DBNull flag makes ToBoolean throw.
 				if (!Conversions.ToBoolean(dataRow["FEVER"]))
 				{
-					this.a(ref text, "発熱、");
+					this.RemoveBlock(ref text, "発熱、");
 				}
 				if (!Conversions.ToBoolean(dataRow["EMESIS"]))
 				{
-					this.a(ref text, "嘔吐、");
+					this.RemoveBlock(ref text, "嘔吐、");
 				}
 				if (!Conversions.ToBoolean(dataRow["COUGH"]))
 				{
-					this.a(ref text, "咳、");
+					this.RemoveBlock(ref text, "咳、");
 				}
 				if (!Conversions.ToBoolean(dataRow["DISCHARGE"]))
 				{
-					this.a(ref text, "鼻水、");
+					this.RemoveBlock(ref text, "鼻水、");
 				}
 				if (!Conversions.ToBoolean(dataRow["WEIGTH_CHANGE"]))
 				{
-					this.a(ref text, "体重変動、");
+					this.RemoveBlock(ref text, "体重変動、");
 				}
 				if (!Conversions.ToBoolean(dataRow["FEED"]))
 				{
-					this.a(ref text, "食欲、");
+					this.RemoveBlock(ref text, "食欲、");
 				}
 				if (!Conversions.ToBoolean(dataRow["DRINK"]))
 				{
-					this.a(ref text, "飲水量、");
+					this.RemoveBlock(ref text, "飲水量、");
 				}
 				if (!Conversions.ToBoolean(dataRow["URINE"]))
 				{
-					this.a(ref text, "尿量、");
+					this.RemoveBlock(ref text, "尿量、");
 				}
 				if (bArrange)
 				{
-					this.a(ref text);
+					this.RemoveHeadingBlocks(ref text);
 				}
 				else
 				{
 					int hospNo = Conversions.ToInteger(dataTable.Rows[0]["HOSP_NO"]);
-					this.wq(ref text, this.mzd, hospNo);
+					this.TagHeadingLinks(ref text, this.mzd, hospNo);
 				}
 				result = text;
 			}
@@ -377,10 +377,10 @@ namespace EvviZo
 			string result;
 			// The template string itself chooses the exam type. An exam with no matching row
 			// returns empty before a or w runs.
-			if (Operators.CompareString(key, this.mxr, false) == 0)
+			if (Operators.CompareString(key, this.NyoExamKind, false) == 0)
 			{
 				value = "エンテロトキシン検査";
-				array = this.mvm.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+				array = this.NyoExamTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array.Length > 0)
 				{
 					object obj;
@@ -409,10 +409,10 @@ namespace EvviZo
 					return result;
 				}
 			}
-			else if (Operators.CompareString(key, this.mxs, false) == 0)
+			else if (Operators.CompareString(key, this.BenExamKind, false) == 0)
 			{
 				value = "外耳検査";
-				DataRow[] array2 = this.mvq.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+				DataRow[] array2 = this.BenExamTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array2.Length > 0)
 				{
 					object obj;
@@ -441,11 +441,11 @@ namespace EvviZo
 			sEtc = sEtc.Replace("<COMMENT>", value2);
 			if (bArrange)
 			{
-				this.a(ref sEtc);
+				this.RemoveHeadingBlocks(ref sEtc);
 			}
 			else
 			{
-				this.wq(ref sEtc, template, nHospNo);
+				this.TagHeadingLinks(ref sEtc, template, nHospNo);
 			}
 			result = sEtc;
 			return result;
@@ -485,7 +485,7 @@ namespace EvviZo
 				}
 				if (list.Count > 1)
 				{
-					list = wvw(list);
+					list = getVvpCode(list);
 				}
 				int num7 = 0;
 				int num8 = listItemTagComplete.Count - 1;
@@ -506,7 +506,7 @@ namespace EvviZo
 				}
 				if (list2.Count > 1)
 				{
-					list2 = wvy(list2);
+					list2 = getPhpCode(list2);
 				}
 				int num12 = 0;
 				int num13 = listItemTagComplete.Count - 1;
@@ -527,7 +527,7 @@ namespace EvviZo
 				}
 				if (list3.Count > 1)
 				{
-					list3 = this.x(list3);
+					list3 = this.getPinCode(list3);
 				}
 				int num17 = 0;
 				int num18 = listItemTagComplete.Count - 1;
@@ -560,14 +560,14 @@ namespace EvviZo
 					string text = "";
 					try
 					{
-						text = Conversions.ToString(this.mzl.Rows[0]["STEROID_LIST"]);
+						text = Conversions.ToString(this.TemplateTable.Rows[0]["STEROID_LIST"]);
 					}
 					catch (Exception ex)
 					{
 						ProjectData.SetProjectError(ex);
 						ProjectData.ClearProjectError();
 					}
-					text = wvf(text);
+					text = CleanTemplate(text);
 					string oldValue = text;
 					string newValue = (string)kk.ansp() + this.mzj + (string)kk.aazi() + Conversions.ToString(nHospNo) + (string)kk.anuu();
 					text = oldValue.Replace("<IMG_SRC_CARTE_BODY_CATEGORY_NAIKA_01>", newValue);
@@ -575,7 +575,7 @@ namespace EvviZo
 					string text2 = "";
 					try
 					{
-						text2 = Conversions.ToString(this.mzl.Rows[0]["STEROID_HISTORY_LIST"]);
+						text2 = Conversions.ToString(this.TemplateTable.Rows[0]["STEROID_HISTORY_LIST"]);
 					}
 					catch (Exception ex2)
 					{
@@ -583,7 +583,7 @@ namespace EvviZo
 						Exception ex3 = ex2;
 						ProjectData.ClearProjectError();
 					}
-					text2 = wvf(text2);
+					text2 = CleanTemplate(text2);
 					// Sections are appended in a fixed order: allergy vaccine, steroid medicine,
 					// ointment, then immunotherapy. They all share one STEROID_HISTORY_LIST
 					// template.
@@ -634,7 +634,7 @@ namespace EvviZo
 
 		private string BuildAllergyVaccineHtml(int nHospNo, string stringSteroidHistory, bool bArrange)
 		{
-			DataRow[] array = this.mup.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.VaccineTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -751,11 +751,11 @@ namespace EvviZo
 					stringSteroidHistory = stringSteroidHistory.Replace((string)kk.anuj(), text2);
 					if (bArrange)
 					{
-						this.a(ref stringSteroidHistory);
+						this.RemoveHeadingBlocks(ref stringSteroidHistory);
 					}
 					else
 					{
-						this.wq(ref stringSteroidHistory, this.mxt, nHospNo);
+						this.TagHeadingLinks(ref stringSteroidHistory, this.VacKind, nHospNo);
 					}
 					result = stringSteroidHistory;
 				}
@@ -787,7 +787,7 @@ namespace EvviZo
 
 		private string BuildSteroidMedicineHtml(int nHospNo, string stringSteriod, bool bArrange)
 		{
-			DataRow[] array = this.muu.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.FilariaTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -821,7 +821,7 @@ namespace EvviZo
 				stringSteriod = stringSteriod.Replace((string)kk.anuj(), text2);
 				if (bArrange)
 				{
-					this.a(ref stringSteriod);
+					this.RemoveHeadingBlocks(ref stringSteriod);
 				}
 				else
 				{
@@ -832,7 +832,7 @@ namespace EvviZo
 					{
 						stringSteriod = stringSteriod.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
 					}
-					this.wq(ref stringSteriod, this.mxu, nHospNo);
+					this.TagHeadingLinks(ref stringSteriod, this.FilaKind, nHospNo);
 				}
 				result = stringSteriod;
 			}
@@ -863,7 +863,7 @@ namespace EvviZo
 
 		private string BuildOintmentHtml(int nHospNo, string stringSteroidHistory, bool bArrange)
 		{
-			DataRow[] array = this.mva.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.NomiTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -899,14 +899,14 @@ namespace EvviZo
 				stringSteroidHistory = stringSteroidHistory.Replace((string)kk.anuj(), text2);
 				if (bArrange)
 				{
-					this.a(ref stringSteroidHistory);
+					this.RemoveHeadingBlocks(ref stringSteroidHistory);
 				}
 				else
 				{
 					// Ointments always have the marker removed in this mode, whatever their
 					// side-effect notes say.
 					stringSteroidHistory = stringSteroidHistory.Replace("<DISPLAY_IF_ADVERSE_REACTIONS_EXIST>", "");
-					this.wq(ref stringSteroidHistory, this.mxv, nHospNo);
+					this.TagHeadingLinks(ref stringSteroidHistory, this.NomiKind, nHospNo);
 				}
 				result = stringSteroidHistory;
 			}
@@ -915,7 +915,7 @@ namespace EvviZo
 
 		private string BuildImmunotherapyHtml(int nHospNo, bool bArrange)
 		{
-			DataRow[] array = this.mvc.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.KyokenTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -926,14 +926,14 @@ namespace EvviZo
 				string text = "";
 				try
 				{
-					text = Conversions.ToString(this.mzl.Rows[0]["TEMPLATE_IMMUNOTHERAPY"]);
+					text = Conversions.ToString(this.TemplateTable.Rows[0]["TEMPLATE_IMMUNOTHERAPY"]);
 				}
 				catch (Exception ex)
 				{
 					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				DataRow dataRow = array[0];
 				string text2 = "";
 				string text3 = "";
@@ -986,11 +986,11 @@ namespace EvviZo
 				text = text.Replace("<HTML_IF_IMMUNOTHERAPY_INFO_ORAL>", text4);
 				if (bArrange)
 				{
-					this.a(ref text);
+					this.RemoveHeadingBlocks(ref text);
 				}
 				else
 				{
-					this.wq(ref text, this.mxw, nHospNo);
+					this.TagHeadingLinks(ref text, this.KyokenKind, nHospNo);
 				}
 				result = text;
 			}
@@ -999,7 +999,7 @@ namespace EvviZo
 
 		private string BuildOralAllergyHtml(int nHospNo)
 		{
-			DataRow[] array = this.myk.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+			DataRow[] array = this.VitalTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 			string result;
 			if (array.Length == 0)
 			{
@@ -1025,18 +1025,18 @@ namespace EvviZo
 						((IDisposable)sqlDataAdapter).Dispose();
 					}
 				}
-				text = wvf(text);
+				text = CleanTemplate(text);
 				string oldValue = text;
 				string newValue = (string)kk.ansp() + this.mze + (string)kk.aazi() + Conversions.ToString(nHospNo) + (string)kk.antx();
 				text = oldValue.Replace("<IMG_SRC_CARTE_BODY_CATEGORY_ALLERGY_DERMATO_01>", newValue);
 				// w is applied before the note placeholders are filled, so the notes text itself
 				// never passes through w.
-				this.wq(ref text, this.myy, nHospNo);
+				this.TagHeadingLinks(ref text, this.myy, nHospNo);
 				string value = "";
 				// A null COMMENT_ORAL_ALLE or COMMENT_SPEC_ALLE gives an empty string. The
-				// specific-allergy comment stays empty when myl has no row.
+				// specific-allergy comment stays empty when SoapTable has no row.
 				string text3 = Information.IsDBNull(array[0]["COMMENT_ORAL_ALLE"]) ? "" : Conversions.ToString(array[0]["COMMENT_ORAL_ALLE"]);
-				DataRow[] array2 = this.myl.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
+				DataRow[] array2 = this.SoapTable.Select("HOSP_NO = " + Conversions.ToString(nHospNo));
 				if (array2.Length > 0)
 				{
 					value = Information.IsDBNull(array2[0]["COMMENT_SPEC_ALLE"]) ? "" : Conversions.ToString(array2[0]["COMMENT_SPEC_ALLE"]);

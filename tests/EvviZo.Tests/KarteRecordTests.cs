@@ -34,12 +34,12 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// A click on a link of a record's heading (nak joins each link to yf). a() writes the link, the
+		// A click on a link of a record's heading (WebBrowser1_DocumentCompleted joins each link to HeadingLink_Click). InsertLinkTags writes the link, the
 		// record's kind and its id with the hidden separator; the hidden link and kind names get their
 		// own field names as stand-ins. Returns the forms the click opened.
 		internal static List<Form> ClickLink(FormConsultHistory karte, string link, string kind, int id)
 		{
-			string[] names = "mxi mxj mxk mxl mxm mxn mxo mxp mxq mxr mxs mxt mxu mxv mxw".Split(' ');
+			string[] names = "CertificateLink EditLink LabelLink DeleteLink SoapKind CommentKind BloodExamKind FilaExamKind NekoExamKind NyoExamKind BenExamKind VacKind FilaKind NomiKind KyokenKind".Split(' ');
 			string separator = (string)typeof(MDIParentStart).Assembly.GetType("g.kk").GetMethod("aazi", Reflect.Any).Invoke(null, null);
 			object element = Activator.CreateInstance(typeof(HtmlElement), Reflect.Any, null, new object[] { null, null, new PageElement(link + separator + kind + separator + id).GetTransparentProxy() }, null);
 			using (ModalCloser closer = new ModalCloser())
@@ -47,7 +47,7 @@ namespace EvviZo.Tests.Jobs
 				try
 				{
 					Array.ForEach(names, name => Reflect.Set(karte, name, name));
-					Reflect.Call(karte, "yf", element, EventArgs.Empty);
+					Reflect.Call(karte, "HeadingLink_Click", element, EventArgs.Empty);
 				}
 				finally
 				{
@@ -57,17 +57,17 @@ namespace EvviZo.Tests.Jobs
 			}
 		}
 
-		// The certificate settings of the filaria and blood exams (mxi), the edits of the urine exam, the
-		// blood exam, the comment and the SOAP (mxj) and the comment's delete (mxl), each through its kind's
+		// The certificate settings of the filaria and blood exams (CertificateLink), the edits of the urine exam, the
+		// blood exam, the comment and the SOAP (EditLink) and the comment's delete (DeleteLink), each through its kind's
 		// dispatcher.
 		[Theory]
-		[InlineData("mxi", "mxp")]
-		[InlineData("mxj", "mxr")]
-		[InlineData("mxj", "mxo")]
-		[InlineData("mxi", "mxo")]
-		[InlineData("mxl", "mxn")]
-		[InlineData("mxj", "mxn")]
-		[InlineData("mxj", "mxm")]
+		[InlineData("CertificateLink", "FilaExamKind")]
+		[InlineData("EditLink", "NyoExamKind")]
+		[InlineData("EditLink", "BloodExamKind")]
+		[InlineData("CertificateLink", "BloodExamKind")]
+		[InlineData("DeleteLink", "CommentKind")]
+		[InlineData("EditLink", "CommentKind")]
+		[InlineData("EditLink", "SoapKind")]
 		public void HeadingLinkAsksForTheLicence(string link, string kind)
 		{
 			FormConsultHistory karte = Reflect.OpenPetKarte();
