@@ -16,13 +16,13 @@ namespace EvviZo
         {
             get
             {
-                return kpv;
+                return _lbl_multi_deposit_total;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpv = value;
+                _lbl_multi_deposit_total = value;
             }
         }
 
@@ -30,13 +30,13 @@ namespace EvviZo
         {
             get
             {
-                return kpw;
+                return _lbl_multi_deposit_remain;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpw = value;
+                _lbl_multi_deposit_remain = value;
             }
         }
 
@@ -44,13 +44,13 @@ namespace EvviZo
         {
             get
             {
-                return kpx;
+                return _Label76;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpx = value;
+                _Label76 = value;
             }
         }
 
@@ -58,13 +58,13 @@ namespace EvviZo
         {
             get
             {
-                return kpy;
+                return _Label77;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpy = value;
+                _Label77 = value;
             }
         }
 
@@ -72,13 +72,13 @@ namespace EvviZo
         {
             get
             {
-                return kpz;
+                return _Label79;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpz = value;
+                _Label79 = value;
             }
         }
 
@@ -86,13 +86,13 @@ namespace EvviZo
         {
             get
             {
-                return kqa;
+                return _pnl_multi_unpaid;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqa = value;
+                _pnl_multi_unpaid = value;
             }
         }
 
@@ -100,13 +100,13 @@ namespace EvviZo
         {
             get
             {
-                return kqb;
+                return _Label81;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqb = value;
+                _Label81 = value;
             }
         }
 
@@ -114,7 +114,7 @@ namespace EvviZo
         {
             get
             {
-                return kqc;
+                return _cbx_multi_unpaid_notpay;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -124,15 +124,15 @@ namespace EvviZo
                 // Replacing the control therefore never leaves Kg attached twice or still attached
                 // to a discarded checkbox.
                 EventHandler obj = Kg;
-                if (kqc != null)
+                if (_cbx_multi_unpaid_notpay != null)
                 {
-                    kqc.CheckedChanged -= obj;
+                    _cbx_multi_unpaid_notpay.CheckedChanged -= obj;
                 }
 
-                kqc = value;
-                if (kqc != null)
+                _cbx_multi_unpaid_notpay = value;
+                if (_cbx_multi_unpaid_notpay != null)
                 {
-                    kqc.CheckedChanged += obj;
+                    _cbx_multi_unpaid_notpay.CheckedChanged += obj;
                 }
             }
         }
@@ -141,13 +141,13 @@ namespace EvviZo
         {
             get
             {
-                return kqd;
+                return _Label83;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqd = value;
+                _Label83 = value;
             }
         }
 
@@ -155,13 +155,13 @@ namespace EvviZo
         {
             get
             {
-                return kqe;
+                return _lbl_multi_unpaid_withdrawal;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqe = value;
+                _lbl_multi_unpaid_withdrawal = value;
             }
         }
 
@@ -169,13 +169,13 @@ namespace EvviZo
         {
             get
             {
-                return kqf;
+                return _pnl_multi_payment;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqf = value;
+                _pnl_multi_payment = value;
             }
         }
 
@@ -183,7 +183,7 @@ namespace EvviZo
         {
             get
             {
-                return kqg;
+                return _lbl_multi_payment;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -192,15 +192,15 @@ namespace EvviZo
                 // TextChanged moves with the label when it is reassigned. Assigning null simply
                 // detaches Kv.
                 EventHandler obj = Kv;
-                if (kqg != null)
+                if (_lbl_multi_payment != null)
                 {
-                    kqg.TextChanged -= obj;
+                    _lbl_multi_payment.TextChanged -= obj;
                 }
 
-                kqg = value;
-                if (kqg != null)
+                _lbl_multi_payment = value;
+                if (_lbl_multi_payment != null)
                 {
-                    kqg.TextChanged += obj;
+                    _lbl_multi_payment.TextChanged += obj;
                 }
             }
         }
@@ -209,22 +209,22 @@ namespace EvviZo
         {
             get
             {
-                return kqh;
+                return _lbl_multi_open_paymentedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = Ka;
-                if (kqh != null)
+                if (_lbl_multi_open_paymentedit != null)
                 {
-                    kqh.Click -= obj;
+                    _lbl_multi_open_paymentedit.Click -= obj;
                 }
 
-                kqh = value;
-                if (kqh != null)
+                _lbl_multi_open_paymentedit = value;
+                if (_lbl_multi_open_paymentedit != null)
                 {
-                    kqh.Click += obj;
+                    _lbl_multi_open_paymentedit.Click += obj;
                 }
             }
         }
@@ -233,13 +233,13 @@ namespace EvviZo
         {
             get
             {
-                return kqi;
+                return _lbl_multi_cap_payment;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqi = value;
+                _lbl_multi_cap_payment = value;
             }
         }
 
@@ -247,22 +247,22 @@ namespace EvviZo
         {
             get
             {
-                return kqj;
+                return _lbl_multi_payment_title;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = K8;
-                if (kqj != null)
+                if (_lbl_multi_payment_title != null)
                 {
-                    kqj.TextChanged -= obj;
+                    _lbl_multi_payment_title.TextChanged -= obj;
                 }
 
-                kqj = value;
-                if (kqj != null)
+                _lbl_multi_payment_title = value;
+                if (_lbl_multi_payment_title != null)
                 {
-                    kqj.TextChanged += obj;
+                    _lbl_multi_payment_title.TextChanged += obj;
                 }
             }
         }
@@ -271,13 +271,13 @@ namespace EvviZo
         {
             get
             {
-                return kqk;
+                return _lbl_multi_payment_creditcardcorp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqk = value;
+                _lbl_multi_payment_creditcardcorp = value;
             }
         }
 
@@ -285,22 +285,22 @@ namespace EvviZo
         {
             get
             {
-                return kql;
+                return _btn_multi_next_prev;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = q4;
-                if (kql != null)
+                if (_btn_multi_next_prev != null)
                 {
-                    kql.Click -= obj;
+                    _btn_multi_next_prev.Click -= obj;
                 }
 
-                kql = value;
-                if (kql != null)
+                _btn_multi_next_prev = value;
+                if (_btn_multi_next_prev != null)
                 {
-                    kql.Click += obj;
+                    _btn_multi_next_prev.Click += obj;
                 }
             }
         }
@@ -309,13 +309,13 @@ namespace EvviZo
         {
             get
             {
-                return kqm;
+                return _pnl_multi_spec_list;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqm = value;
+                _pnl_multi_spec_list = value;
             }
         }
 
@@ -323,13 +323,13 @@ namespace EvviZo
         {
             get
             {
-                return kqn;
+                return _scrollbar_multi_spec;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqn = value;
+                _scrollbar_multi_spec = value;
             }
         }
 
@@ -337,22 +337,22 @@ namespace EvviZo
         {
             get
             {
-                return kqo;
+                return _rbtn_pet_multi;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = qu;
-                if (kqo != null)
+                if (_rbtn_pet_multi != null)
                 {
-                    kqo.CheckedChanged -= obj;
+                    _rbtn_pet_multi.CheckedChanged -= obj;
                 }
 
-                kqo = value;
-                if (kqo != null)
+                _rbtn_pet_multi = value;
+                if (_rbtn_pet_multi != null)
                 {
-                    kqo.CheckedChanged += obj;
+                    _rbtn_pet_multi.CheckedChanged += obj;
                 }
             }
         }
@@ -361,13 +361,13 @@ namespace EvviZo
         {
             get
             {
-                return kqp;
+                return _lbl_multi_payment_edit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqp = value;
+                _lbl_multi_payment_edit = value;
             }
         }
 
@@ -375,13 +375,13 @@ namespace EvviZo
         {
             get
             {
-                return kqq;
+                return _lbl_multi_payment_edit_cap;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqq = value;
+                _lbl_multi_payment_edit_cap = value;
             }
         }
 
@@ -389,22 +389,22 @@ namespace EvviZo
         {
             get
             {
-                return kqr;
+                return _lbl_open_depositedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = G9;
-                if (kqr != null)
+                if (_lbl_open_depositedit != null)
                 {
-                    kqr.Click -= obj;
+                    _lbl_open_depositedit.Click -= obj;
                 }
 
-                kqr = value;
-                if (kqr != null)
+                _lbl_open_depositedit = value;
+                if (_lbl_open_depositedit != null)
                 {
-                    kqr.Click += obj;
+                    _lbl_open_depositedit.Click += obj;
                 }
             }
         }
@@ -413,22 +413,22 @@ namespace EvviZo
         {
             get
             {
-                return kqs;
+                return _lbl_close_depositedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = Gx;
-                if (kqs != null)
+                if (_lbl_close_depositedit != null)
                 {
-                    kqs.Click -= obj;
+                    _lbl_close_depositedit.Click -= obj;
                 }
 
-                kqs = value;
-                if (kqs != null)
+                _lbl_close_depositedit = value;
+                if (_lbl_close_depositedit != null)
                 {
-                    kqs.Click += obj;
+                    _lbl_close_depositedit.Click += obj;
                 }
             }
         }
@@ -437,22 +437,22 @@ namespace EvviZo
         {
             get
             {
-                return kqt;
+                return _lbl_open_paymentedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = zu;
-                if (kqt != null)
+                if (_lbl_open_paymentedit != null)
                 {
-                    kqt.Click -= obj;
+                    _lbl_open_paymentedit.Click -= obj;
                 }
 
-                kqt = value;
-                if (kqt != null)
+                _lbl_open_paymentedit = value;
+                if (_lbl_open_paymentedit != null)
                 {
-                    kqt.Click += obj;
+                    _lbl_open_paymentedit.Click += obj;
                 }
             }
         }
@@ -461,22 +461,22 @@ namespace EvviZo
         {
             get
             {
-                return kqu;
+                return _lbl_close_paymentedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = zm;
-                if (kqu != null)
+                if (_lbl_close_paymentedit != null)
                 {
-                    kqu.Click -= obj;
+                    _lbl_close_paymentedit.Click -= obj;
                 }
 
-                kqu = value;
-                if (kqu != null)
+                _lbl_close_paymentedit = value;
+                if (_lbl_close_paymentedit != null)
                 {
-                    kqu.Click += obj;
+                    _lbl_close_paymentedit.Click += obj;
                 }
             }
         }
@@ -485,13 +485,13 @@ namespace EvviZo
         {
             get
             {
-                return kqv;
+                return _lbl_multi_payment_info;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqv = value;
+                _lbl_multi_payment_info = value;
             }
         }
 
@@ -499,13 +499,13 @@ namespace EvviZo
         {
             get
             {
-                return kqw;
+                return _pnl_payment_spread1_msg;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqw = value;
+                _pnl_payment_spread1_msg = value;
             }
         }
 
@@ -513,13 +513,13 @@ namespace EvviZo
         {
             get
             {
-                return kqx;
+                return _pnl_multi_payment_spread1_msg;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqx = value;
+                _pnl_multi_payment_spread1_msg = value;
             }
         }
 
@@ -527,13 +527,13 @@ namespace EvviZo
         {
             get
             {
-                return kqy;
+                return _lbl_spread1_msg2;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqy = value;
+                _lbl_spread1_msg2 = value;
             }
         }
 
@@ -541,13 +541,13 @@ namespace EvviZo
         {
             get
             {
-                return kqz;
+                return _lbl_spread1_msg1;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqz = value;
+                _lbl_spread1_msg1 = value;
             }
         }
 
@@ -555,13 +555,13 @@ namespace EvviZo
         {
             get
             {
-                return kra;
+                return _Panel6;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kra = value;
+                _Panel6 = value;
             }
         }
 
@@ -569,13 +569,13 @@ namespace EvviZo
         {
             get
             {
-                return krb;
+                return _Panel7;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krb = value;
+                _Panel7 = value;
             }
         }
 
@@ -583,13 +583,13 @@ namespace EvviZo
         {
             get
             {
-                return krc;
+                return _Label65;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krc = value;
+                _Label65 = value;
             }
         }
 
@@ -597,13 +597,13 @@ namespace EvviZo
         {
             get
             {
-                return krd;
+                return _Label85;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krd = value;
+                _Label85 = value;
             }
         }
 
@@ -611,13 +611,13 @@ namespace EvviZo
         {
             get
             {
-                return kre;
+                return _gbx_multi_spread1_anicom;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kre = value;
+                _gbx_multi_spread1_anicom = value;
             }
         }
 
@@ -625,13 +625,13 @@ namespace EvviZo
         {
             get
             {
-                return krf;
+                return _Label86;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krf = value;
+                _Label86 = value;
             }
         }
 
@@ -639,13 +639,13 @@ namespace EvviZo
         {
             get
             {
-                return krg;
+                return _pnl_spec_editing;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krg = value;
+                _pnl_spec_editing = value;
             }
         }
 
@@ -653,7 +653,7 @@ namespace EvviZo
         {
             get
             {
-                return krh;
+                return _cbbx_specselect_edit_disp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -662,15 +662,15 @@ namespace EvviZo
                 // Each selection change on the combo box calls br. The handler is moved when the
                 // control is replaced.
                 EventHandler obj = br;
-                if (krh != null)
+                if (_cbbx_specselect_edit_disp != null)
                 {
-                    krh.SelectedIndexChanged -= obj;
+                    _cbbx_specselect_edit_disp.SelectedIndexChanged -= obj;
                 }
 
-                krh = value;
-                if (krh != null)
+                _cbbx_specselect_edit_disp = value;
+                if (_cbbx_specselect_edit_disp != null)
                 {
-                    krh.SelectedIndexChanged += obj;
+                    _cbbx_specselect_edit_disp.SelectedIndexChanged += obj;
                 }
             }
         }
@@ -679,22 +679,22 @@ namespace EvviZo
         {
             get
             {
-                return kri;
+                return _btn_copy_spec_detail;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = c8;
-                if (kri != null)
+                if (_btn_copy_spec_detail != null)
                 {
-                    kri.Click -= obj;
+                    _btn_copy_spec_detail.Click -= obj;
                 }
 
-                kri = value;
-                if (kri != null)
+                _btn_copy_spec_detail = value;
+                if (_btn_copy_spec_detail != null)
                 {
-                    kri.Click += obj;
+                    _btn_copy_spec_detail.Click += obj;
                 }
             }
         }
@@ -703,7 +703,7 @@ namespace EvviZo
         {
             get
             {
-                return krj;
+                return _tbx_diagnosis1_anicom_ipet_disp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -713,17 +713,17 @@ namespace EvviZo
                 // detached together and reattached together, so they stay paired.
                 EventHandler obj = KS;
                 EventHandler obj2 = KM;
-                if (krj != null)
+                if (_tbx_diagnosis1_anicom_ipet_disp != null)
                 {
-                    krj.Leave -= obj;
-                    krj.Enter -= obj2;
+                    _tbx_diagnosis1_anicom_ipet_disp.Leave -= obj;
+                    _tbx_diagnosis1_anicom_ipet_disp.Enter -= obj2;
                 }
 
-                krj = value;
-                if (krj != null)
+                _tbx_diagnosis1_anicom_ipet_disp = value;
+                if (_tbx_diagnosis1_anicom_ipet_disp != null)
                 {
-                    krj.Leave += obj;
-                    krj.Enter += obj2;
+                    _tbx_diagnosis1_anicom_ipet_disp.Leave += obj;
+                    _tbx_diagnosis1_anicom_ipet_disp.Enter += obj2;
                 }
             }
         }
@@ -732,7 +732,7 @@ namespace EvviZo
         {
             get
             {
-                return krk;
+                return _tbx_diagnosis2_anicom_ipet_disp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -741,17 +741,17 @@ namespace EvviZo
                 // This follows the same paired Leave and Enter pattern, with K2 and KE.
                 EventHandler obj = K2;
                 EventHandler obj2 = KE;
-                if (krk != null)
+                if (_tbx_diagnosis2_anicom_ipet_disp != null)
                 {
-                    krk.Leave -= obj;
-                    krk.Enter -= obj2;
+                    _tbx_diagnosis2_anicom_ipet_disp.Leave -= obj;
+                    _tbx_diagnosis2_anicom_ipet_disp.Enter -= obj2;
                 }
 
-                krk = value;
-                if (krk != null)
+                _tbx_diagnosis2_anicom_ipet_disp = value;
+                if (_tbx_diagnosis2_anicom_ipet_disp != null)
                 {
-                    krk.Leave += obj;
-                    krk.Enter += obj2;
+                    _tbx_diagnosis2_anicom_ipet_disp.Leave += obj;
+                    _tbx_diagnosis2_anicom_ipet_disp.Enter += obj2;
                 }
             }
         }
@@ -760,13 +760,13 @@ namespace EvviZo
         {
             get
             {
-                return krl;
+                return _lbl_multi_selfreg_print_info;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krl = value;
+                _lbl_multi_selfreg_print_info = value;
             }
         }
 
@@ -774,13 +774,13 @@ namespace EvviZo
         {
             get
             {
-                return krm;
+                return _lbl_selfreg_print_info;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krm = value;
+                _lbl_selfreg_print_info = value;
             }
         }
 
@@ -788,22 +788,22 @@ namespace EvviZo
         {
             get
             {
-                return krn;
+                return _btn_print_specsheet_setting_only;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = KX;
-                if (krn != null)
+                if (_btn_print_specsheet_setting_only != null)
                 {
-                    krn.Click -= obj;
+                    _btn_print_specsheet_setting_only.Click -= obj;
                 }
 
-                krn = value;
-                if (krn != null)
+                _btn_print_specsheet_setting_only = value;
+                if (_btn_print_specsheet_setting_only != null)
                 {
-                    krn.Click += obj;
+                    _btn_print_specsheet_setting_only.Click += obj;
                 }
             }
         }
@@ -812,22 +812,22 @@ namespace EvviZo
         {
             get
             {
-                return kro;
+                return _btn_multi_print_specsheet_setting_only;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = KN;
-                if (kro != null)
+                if (_btn_multi_print_specsheet_setting_only != null)
                 {
-                    kro.Click -= obj;
+                    _btn_multi_print_specsheet_setting_only.Click -= obj;
                 }
 
-                kro = value;
-                if (kro != null)
+                _btn_multi_print_specsheet_setting_only = value;
+                if (_btn_multi_print_specsheet_setting_only != null)
                 {
-                    kro.Click += obj;
+                    _btn_multi_print_specsheet_setting_only.Click += obj;
                 }
             }
         }
@@ -836,22 +836,22 @@ namespace EvviZo
         {
             get
             {
-                return krp;
+                return _btn_print_receipt_withdrawal_setting_only;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler obj = KA;
-                if (krp != null)
+                if (_btn_print_receipt_withdrawal_setting_only != null)
                 {
-                    krp.Click -= obj;
+                    _btn_print_receipt_withdrawal_setting_only.Click -= obj;
                 }
 
-                krp = value;
-                if (krp != null)
+                _btn_print_receipt_withdrawal_setting_only = value;
+                if (_btn_print_receipt_withdrawal_setting_only != null)
                 {
-                    krp.Click += obj;
+                    _btn_print_receipt_withdrawal_setting_only.Click += obj;
                 }
             }
         }
@@ -860,7 +860,7 @@ namespace EvviZo
         {
             get
             {
-                return krq;
+                return _pbx_ins_payment_detail;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -869,15 +869,15 @@ namespace EvviZo
                 // This is a MouseEventHandler rather than an EventHandler. D therefore receives
                 // the click position as well.
                 MouseEventHandler obj = D;
-                if (krq != null)
+                if (_pbx_ins_payment_detail != null)
                 {
-                    krq.MouseClick -= obj;
+                    _pbx_ins_payment_detail.MouseClick -= obj;
                 }
 
-                krq = value;
-                if (krq != null)
+                _pbx_ins_payment_detail = value;
+                if (_pbx_ins_payment_detail != null)
                 {
-                    krq.MouseClick += obj;
+                    _pbx_ins_payment_detail.MouseClick += obj;
                 }
             }
         }
@@ -886,13 +886,13 @@ namespace EvviZo
         {
             get
             {
-                return krr;
+                return _lbl_disclaimer_specsheet;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krr = value;
+                _lbl_disclaimer_specsheet = value;
             }
         }
 

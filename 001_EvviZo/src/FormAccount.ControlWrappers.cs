@@ -11,13 +11,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kmp;
+				Panel result = this._pnl_pt;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kmp = value;
+				this._pnl_pt = value;
 			}
 		}
 
@@ -25,13 +25,13 @@ namespace EvviZo
 		{
 			get
 			{
-				GroupBox result = this.kmq;
+				GroupBox result = this._GroupBox8;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kmq = value;
+				this._GroupBox8 = value;
 			}
 		}
 
@@ -39,13 +39,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kmr;
+				Label result = this._lbl_pt;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kmr = value;
+				this._lbl_pt = value;
 			}
 		}
 
@@ -53,13 +53,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Timer result = this.kms;
+				Timer result = this._Timer1;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kms = value;
+				this._Timer1 = value;
 			}
 		}
 
@@ -67,23 +67,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kmt;
+				Button result = this._btn_do_last_diag_anicom_ipet;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.vo);
-				bool flag = this.kmt != null;
+				bool flag = this._btn_do_last_diag_anicom_ipet != null;
 				if (flag)
 				{
-					this.kmt.Click -= value2;
+					this._btn_do_last_diag_anicom_ipet.Click -= value2;
 				}
-				this.kmt = value;
-				bool flag2 = this.kmt != null;
+				this._btn_do_last_diag_anicom_ipet = value;
+				bool flag2 = this._btn_do_last_diag_anicom_ipet != null;
 				if (flag2)
 				{
-					this.kmt.Click += value2;
+					this._btn_do_last_diag_anicom_ipet.Click += value2;
 				}
 			}
 		}
@@ -92,23 +92,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kmu;
+				Button result = this._btn_do_last_diag2_pf;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.xm);
-				bool flag = this.kmu != null;
+				bool flag = this._btn_do_last_diag2_pf != null;
 				if (flag)
 				{
-					this.kmu.Click -= value2;
+					this._btn_do_last_diag2_pf.Click -= value2;
 				}
-				this.kmu = value;
-				bool flag2 = this.kmu != null;
+				this._btn_do_last_diag2_pf = value;
+				bool flag2 = this._btn_do_last_diag2_pf != null;
 				if (flag2)
 				{
-					this.kmu.Click += value2;
+					this._btn_do_last_diag2_pf.Click += value2;
 				}
 			}
 		}
@@ -117,23 +117,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kmv;
+				Button result = this._btn_do_last_diag1_pf;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.xu);
-				bool flag = this.kmv != null;
+				bool flag = this._btn_do_last_diag1_pf != null;
 				if (flag)
 				{
-					this.kmv.Click -= value2;
+					this._btn_do_last_diag1_pf.Click -= value2;
 				}
-				this.kmv = value;
-				bool flag2 = this.kmv != null;
+				this._btn_do_last_diag1_pf = value;
+				bool flag2 = this._btn_do_last_diag1_pf != null;
 				if (flag2)
 				{
-					this.kmv.Click += value2;
+					this._btn_do_last_diag1_pf.Click += value2;
 				}
 			}
 		}
@@ -142,7 +142,7 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kmw;
+				Button result = this._btn_attending_default_page1;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -150,18 +150,18 @@ namespace EvviZo
 			{
 				PaintEventHandler value2 = new PaintEventHandler(this.t);
 				EventHandler value3 = new EventHandler(this.qf);
-				bool flag = this.kmw != null;
+				bool flag = this._btn_attending_default_page1 != null;
 				if (flag)
 				{
-					this.kmw.Paint -= value2;
-					this.kmw.Click -= value3;
+					this._btn_attending_default_page1.Paint -= value2;
+					this._btn_attending_default_page1.Click -= value3;
 				}
-				this.kmw = value;
-				bool flag2 = this.kmw != null;
+				this._btn_attending_default_page1 = value;
+				bool flag2 = this._btn_attending_default_page1 != null;
 				if (flag2)
 				{
-					this.kmw.Paint += value2;
-					this.kmw.Click += value3;
+					this._btn_attending_default_page1.Paint += value2;
+					this._btn_attending_default_page1.Click += value3;
 				}
 			}
 		}
@@ -170,7 +170,7 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kmx;
+				Button result = this._btn_cashier_default;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -178,18 +178,18 @@ namespace EvviZo
 			{
 				EventHandler value2 = new EventHandler(this.qC);
 				PaintEventHandler value3 = new PaintEventHandler(this.M);
-				bool flag = this.kmx != null;
+				bool flag = this._btn_cashier_default != null;
 				if (flag)
 				{
-					this.kmx.Click -= value2;
-					this.kmx.Paint -= value3;
+					this._btn_cashier_default.Click -= value2;
+					this._btn_cashier_default.Paint -= value3;
 				}
-				this.kmx = value;
-				bool flag2 = this.kmx != null;
+				this._btn_cashier_default = value;
+				bool flag2 = this._btn_cashier_default != null;
 				if (flag2)
 				{
-					this.kmx.Click += value2;
-					this.kmx.Paint += value3;
+					this._btn_cashier_default.Click += value2;
+					this._btn_cashier_default.Paint += value3;
 				}
 			}
 		}
@@ -198,13 +198,13 @@ namespace EvviZo
 		{
 			get
 			{
-				C1SizerLight result = this.kmy;
+				C1SizerLight result = this._C1SizerLight1;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kmy = value;
+				this._C1SizerLight1 = value;
 			}
 		}
 
@@ -212,13 +212,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kmz;
+				Panel result = this._pnl_DEBUG;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kmz = value;
+				this._pnl_DEBUG = value;
 			}
 		}
 
@@ -226,13 +226,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kna;
+				Panel result = this._pnl_subdisplay;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kna = value;
+				this._pnl_subdisplay = value;
 			}
 		}
 
@@ -240,13 +240,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knb;
+				Label result = this._lbl_subdisplay_R4;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knb = value;
+				this._lbl_subdisplay_R4 = value;
 			}
 		}
 
@@ -254,13 +254,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knc;
+				Label result = this._lbl_subdisplay_R3;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knc = value;
+				this._lbl_subdisplay_R3 = value;
 			}
 		}
 
@@ -268,13 +268,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knd;
+				Label result = this._lbl_subdisplay_R2;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knd = value;
+				this._lbl_subdisplay_R2 = value;
 			}
 		}
 
@@ -282,13 +282,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kne;
+				Label result = this._lbl_subdisplay_R1;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kne = value;
+				this._lbl_subdisplay_R1 = value;
 			}
 		}
 
@@ -296,13 +296,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knf;
+				Label result = this._lbl_subdisplay_L4;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knf = value;
+				this._lbl_subdisplay_L4 = value;
 			}
 		}
 
@@ -310,13 +310,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kng;
+				Label result = this._lbl_subdisplay_L3;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kng = value;
+				this._lbl_subdisplay_L3 = value;
 			}
 		}
 
@@ -324,13 +324,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knh;
+				Label result = this._lbl_subdisplay_L2;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knh = value;
+				this._lbl_subdisplay_L2 = value;
 			}
 		}
 
@@ -338,13 +338,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kni;
+				Label result = this._lbl_subdisplay_L1;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kni = value;
+				this._lbl_subdisplay_L1 = value;
 			}
 		}
 
@@ -352,13 +352,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.knj;
+				Panel result = this._pnl_subdisplay_calc;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knj = value;
+				this._pnl_subdisplay_calc = value;
 			}
 		}
 
@@ -366,13 +366,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knk;
+				Label result = this._Label69;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knk = value;
+				this._Label69 = value;
 			}
 		}
 
@@ -380,13 +380,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knl;
+				Label result = this._lbl_subdisplay_calc_change;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knl = value;
+				this._lbl_subdisplay_calc_change = value;
 			}
 		}
 
@@ -394,13 +394,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knm;
+				Label result = this._Label59;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knm = value;
+				this._Label59 = value;
 			}
 		}
 
@@ -408,13 +408,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knn;
+				Label result = this._lbl_subdisplay_calc_receive;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knn = value;
+				this._lbl_subdisplay_calc_receive = value;
 			}
 		}
 
@@ -422,13 +422,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kno;
+				Label result = this._Label2;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kno = value;
+				this._Label2 = value;
 			}
 		}
 
@@ -436,13 +436,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.knp;
+				Panel result = this._pnl_multi;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knp = value;
+				this._pnl_multi = value;
 			}
 		}
 
@@ -450,23 +450,23 @@ namespace EvviZo
 		{
 			get
 			{
-				CheckBox result = this.knq;
+				CheckBox result = this._cbx_multi_auto_print;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kt);
-				bool flag = this.knq != null;
+				bool flag = this._cbx_multi_auto_print != null;
 				if (flag)
 				{
-					this.knq.CheckedChanged -= value2;
+					this._cbx_multi_auto_print.CheckedChanged -= value2;
 				}
-				this.knq = value;
-				bool flag2 = this.knq != null;
+				this._cbx_multi_auto_print = value;
+				bool flag2 = this._cbx_multi_auto_print != null;
 				if (flag2)
 				{
-					this.knq.CheckedChanged += value2;
+					this._cbx_multi_auto_print.CheckedChanged += value2;
 				}
 			}
 		}
@@ -475,13 +475,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.knr;
+				Panel result = this._pnl_multi_spec_sheet;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knr = value;
+				this._pnl_multi_spec_sheet = value;
 			}
 		}
 
@@ -489,13 +489,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kns;
+				Panel result = this._pnl_multi_ins;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kns = value;
+				this._pnl_multi_ins = value;
 			}
 		}
 
@@ -503,13 +503,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knt;
+				Label result = this._Label20;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knt = value;
+				this._Label20 = value;
 			}
 		}
 
@@ -517,13 +517,13 @@ namespace EvviZo
 		{
 			get
 			{
-				GroupBox result = this.knu;
+				GroupBox result = this._gbx_multi_ins;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knu = value;
+				this._gbx_multi_ins = value;
 			}
 		}
 
@@ -531,13 +531,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knv;
+				Label result = this._lbl_multi_sum_copayment;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knv = value;
+				this._lbl_multi_sum_copayment = value;
 			}
 		}
 
@@ -545,13 +545,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knw;
+				Label result = this._lbl_multi_sum_inspayment;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knw = value;
+				this._lbl_multi_sum_inspayment = value;
 			}
 		}
 
@@ -559,13 +559,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knx;
+				Label result = this._Label32;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knx = value;
+				this._Label32 = value;
 			}
 		}
 
@@ -573,13 +573,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kny;
+				Label result = this._Label58;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kny = value;
+				this._Label58 = value;
 			}
 		}
 
@@ -587,13 +587,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.knz;
+				Label result = this._lbl_multi_payment_result;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.knz = value;
+				this._lbl_multi_payment_result = value;
 			}
 		}
 
@@ -601,13 +601,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.koa;
+				Label result = this._lbl_multi_payment_result_cap;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koa = value;
+				this._lbl_multi_payment_result_cap = value;
 			}
 		}
 
@@ -615,13 +615,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kob;
+				Label result = this._Label64;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kob = value;
+				this._Label64 = value;
 			}
 		}
 
@@ -629,13 +629,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.koc;
+				Panel result = this._pnl_multi_charge;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koc = value;
+				this._pnl_multi_charge = value;
 			}
 		}
 
@@ -643,13 +643,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kod;
+				Label result = this._lbl_multi_bill_result_cap;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kod = value;
+				this._lbl_multi_bill_result_cap = value;
 			}
 		}
 
@@ -657,13 +657,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.koe;
+				Label result = this._lbl_multi_charge_line;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koe = value;
+				this._lbl_multi_charge_line = value;
 			}
 		}
 
@@ -671,13 +671,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kof;
+				Label result = this._lbl_multi_bill_result;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kof = value;
+				this._lbl_multi_bill_result = value;
 			}
 		}
 
@@ -685,13 +685,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kog;
+				Label result = this._lbl_multi_remain_result;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kog = value;
+				this._lbl_multi_remain_result = value;
 			}
 		}
 
@@ -699,13 +699,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.koh;
+				Panel result = this._pnl_multi_sum_total;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koh = value;
+				this._pnl_multi_sum_total = value;
 			}
 		}
 
@@ -713,13 +713,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.koi;
+				Label result = this._Label66;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koi = value;
+				this._Label66 = value;
 			}
 		}
 
@@ -727,13 +727,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.koj;
+				Label result = this._lbl_multi_sum_total;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koj = value;
+				this._lbl_multi_sum_total = value;
 			}
 		}
 
@@ -741,13 +741,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kok;
+				Label result = this._Label68;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kok = value;
+				this._Label68 = value;
 			}
 		}
 
@@ -755,13 +755,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kol;
+				Panel result = this._pnl_multi_pt;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kol = value;
+				this._pnl_multi_pt = value;
 			}
 		}
 
@@ -769,13 +769,13 @@ namespace EvviZo
 		{
 			get
 			{
-				GroupBox result = this.kom;
+				GroupBox result = this._GroupBox9;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kom = value;
+				this._GroupBox9 = value;
 			}
 		}
 
@@ -783,13 +783,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kon;
+				Label result = this._lbl_multi_pt;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kon = value;
+				this._lbl_multi_pt = value;
 			}
 		}
 
@@ -797,23 +797,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.koo;
+				Button result = this._btn_multi_point;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kz);
-				bool flag = this.koo != null;
+				bool flag = this._btn_multi_point != null;
 				if (flag)
 				{
-					this.koo.Click -= value2;
+					this._btn_multi_point.Click -= value2;
 				}
-				this.koo = value;
-				bool flag2 = this.koo != null;
+				this._btn_multi_point = value;
+				bool flag2 = this._btn_multi_point != null;
 				if (flag2)
 				{
-					this.koo.Click += value2;
+					this._btn_multi_point.Click += value2;
 				}
 			}
 		}
@@ -822,13 +822,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kop;
+				Button result = this._btn_multi_dummy;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kop = value;
+				this._btn_multi_dummy = value;
 			}
 		}
 
@@ -836,23 +836,23 @@ namespace EvviZo
 		{
 			get
 			{
-				CheckBox result = this.koq;
+				CheckBox result = this._cbx_multi_userflag2;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kd);
-				bool flag = this.koq != null;
+				bool flag = this._cbx_multi_userflag2 != null;
 				if (flag)
 				{
-					this.koq.CheckedChanged -= value2;
+					this._cbx_multi_userflag2.CheckedChanged -= value2;
 				}
-				this.koq = value;
-				bool flag2 = this.koq != null;
+				this._cbx_multi_userflag2 = value;
+				bool flag2 = this._cbx_multi_userflag2 != null;
 				if (flag2)
 				{
-					this.koq.CheckedChanged += value2;
+					this._cbx_multi_userflag2.CheckedChanged += value2;
 				}
 			}
 		}
@@ -861,23 +861,23 @@ namespace EvviZo
 		{
 			get
 			{
-				CheckBox result = this.kor;
+				CheckBox result = this._cbx_multi_userflag1;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.KK);
-				bool flag = this.kor != null;
+				bool flag = this._cbx_multi_userflag1 != null;
 				if (flag)
 				{
-					this.kor.CheckedChanged -= value2;
+					this._cbx_multi_userflag1.CheckedChanged -= value2;
 				}
-				this.kor = value;
-				bool flag2 = this.kor != null;
+				this._cbx_multi_userflag1 = value;
+				bool flag2 = this._cbx_multi_userflag1 != null;
 				if (flag2)
 				{
-					this.kor.CheckedChanged += value2;
+					this._cbx_multi_userflag1.CheckedChanged += value2;
 				}
 			}
 		}
@@ -886,13 +886,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kos;
+				Label result = this._lbl_multi_userflag_not_use;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kos = value;
+				this._lbl_multi_userflag_not_use = value;
 			}
 		}
 
@@ -900,7 +900,7 @@ namespace EvviZo
 		{
 			get
 			{
-				TextBox result = this.kot;
+				TextBox result = this._tbx_multi_account_date;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -909,20 +909,20 @@ namespace EvviZo
 				KeyPressEventHandler value2 = new KeyPressEventHandler(this.wp);
 				EventHandler value3 = new EventHandler(this.KH);
 				EventHandler value4 = new EventHandler(this.KG);
-				bool flag = this.kot != null;
+				bool flag = this._tbx_multi_account_date != null;
 				if (flag)
 				{
-					this.kot.KeyPress -= value2;
-					this.kot.Leave -= value3;
-					this.kot.Enter -= value4;
+					this._tbx_multi_account_date.KeyPress -= value2;
+					this._tbx_multi_account_date.Leave -= value3;
+					this._tbx_multi_account_date.Enter -= value4;
 				}
-				this.kot = value;
-				bool flag2 = this.kot != null;
+				this._tbx_multi_account_date = value;
+				bool flag2 = this._tbx_multi_account_date != null;
 				if (flag2)
 				{
-					this.kot.KeyPress += value2;
-					this.kot.Leave += value3;
-					this.kot.Enter += value4;
+					this._tbx_multi_account_date.KeyPress += value2;
+					this._tbx_multi_account_date.Leave += value3;
+					this._tbx_multi_account_date.Enter += value4;
 				}
 			}
 		}
@@ -931,13 +931,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kou;
+				Label result = this._lbl_multi_account_date_cap;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kou = value;
+				this._lbl_multi_account_date_cap = value;
 			}
 		}
 
@@ -945,23 +945,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kov;
+				Button result = this._btn_multi_paydate;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kr);
-				bool flag = this.kov != null;
+				bool flag = this._btn_multi_paydate != null;
 				if (flag)
 				{
-					this.kov.Click -= value2;
+					this._btn_multi_paydate.Click -= value2;
 				}
-				this.kov = value;
-				bool flag2 = this.kov != null;
+				this._btn_multi_paydate = value;
+				bool flag2 = this._btn_multi_paydate != null;
 				if (flag2)
 				{
-					this.kov.Click += value2;
+					this._btn_multi_paydate.Click += value2;
 				}
 			}
 		}
@@ -970,13 +970,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kow;
+				Label result = this._Label70;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kow = value;
+				this._Label70 = value;
 			}
 		}
 
@@ -984,23 +984,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.kox;
+				Button result = this._btn_multi_pay;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Ky);
-				bool flag = this.kox != null;
+				bool flag = this._btn_multi_pay != null;
 				if (flag)
 				{
-					this.kox.Click -= value2;
+					this._btn_multi_pay.Click -= value2;
 				}
-				this.kox = value;
-				bool flag2 = this.kox != null;
+				this._btn_multi_pay = value;
+				bool flag2 = this._btn_multi_pay != null;
 				if (flag2)
 				{
-					this.kox.Click += value2;
+					this._btn_multi_pay.Click += value2;
 				}
 			}
 		}
@@ -1009,13 +1009,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.koy;
+				Label result = this._Label71;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.koy = value;
+				this._Label71 = value;
 			}
 		}
 
@@ -1023,23 +1023,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Button result = this.koz;
+				Button result = this._btn_multi_print_specsheet;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.K1);
-				bool flag = this.koz != null;
+				bool flag = this._btn_multi_print_specsheet != null;
 				if (flag)
 				{
-					this.koz.Click -= value2;
+					this._btn_multi_print_specsheet.Click -= value2;
 				}
-				this.koz = value;
-				bool flag2 = this.koz != null;
+				this._btn_multi_print_specsheet = value;
+				bool flag2 = this._btn_multi_print_specsheet != null;
 				if (flag2)
 				{
-					this.koz.Click += value2;
+					this._btn_multi_print_specsheet.Click += value2;
 				}
 			}
 		}
@@ -1048,13 +1048,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kpa;
+				Panel result = this._pnl_multi_payment_edit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpa = value;
+				this._pnl_multi_payment_edit = value;
 			}
 		}
 
@@ -1062,13 +1062,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpb;
+				Label result = this._Label72;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpb = value;
+				this._Label72 = value;
 			}
 		}
 
@@ -1076,23 +1076,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpc;
+				Label result = this._lbl_multi_close_paymentedit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kw);
-				bool flag = this.kpc != null;
+				bool flag = this._lbl_multi_close_paymentedit != null;
 				if (flag)
 				{
-					this.kpc.Click -= value2;
+					this._lbl_multi_close_paymentedit.Click -= value2;
 				}
-				this.kpc = value;
-				bool flag2 = this.kpc != null;
+				this._lbl_multi_close_paymentedit = value;
+				bool flag2 = this._lbl_multi_close_paymentedit != null;
 				if (flag2)
 				{
-					this.kpc.Click += value2;
+					this._lbl_multi_close_paymentedit.Click += value2;
 				}
 			}
 		}
@@ -1101,13 +1101,13 @@ namespace EvviZo
 		{
 			get
 			{
-				GroupBox result = this.kpd;
+				GroupBox result = this._gbx_multi_paymentterm;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpd = value;
+				this._gbx_multi_paymentterm = value;
 			}
 		}
 
@@ -1115,23 +1115,23 @@ namespace EvviZo
 		{
 			get
 			{
-				RadioButton result = this.kpe;
+				RadioButton result = this._rbtn_multi_payment_creditcardall;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.KW);
-				bool flag = this.kpe != null;
+				bool flag = this._rbtn_multi_payment_creditcardall != null;
 				if (flag)
 				{
-					this.kpe.CheckedChanged -= value2;
+					this._rbtn_multi_payment_creditcardall.CheckedChanged -= value2;
 				}
-				this.kpe = value;
-				bool flag2 = this.kpe != null;
+				this._rbtn_multi_payment_creditcardall = value;
+				bool flag2 = this._rbtn_multi_payment_creditcardall != null;
 				if (flag2)
 				{
-					this.kpe.CheckedChanged += value2;
+					this._rbtn_multi_payment_creditcardall.CheckedChanged += value2;
 				}
 			}
 		}
@@ -1140,23 +1140,23 @@ namespace EvviZo
 		{
 			get
 			{
-				ComboBox result = this.kpf;
+				ComboBox result = this._cbbx_multi_payment_creditcardcorp;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Ke);
-				bool flag = this.kpf != null;
+				bool flag = this._cbbx_multi_payment_creditcardcorp != null;
 				if (flag)
 				{
-					this.kpf.SelectedIndexChanged -= value2;
+					this._cbbx_multi_payment_creditcardcorp.SelectedIndexChanged -= value2;
 				}
-				this.kpf = value;
-				bool flag2 = this.kpf != null;
+				this._cbbx_multi_payment_creditcardcorp = value;
+				bool flag2 = this._cbbx_multi_payment_creditcardcorp != null;
 				if (flag2)
 				{
-					this.kpf.SelectedIndexChanged += value2;
+					this._cbbx_multi_payment_creditcardcorp.SelectedIndexChanged += value2;
 				}
 			}
 		}
@@ -1165,23 +1165,23 @@ namespace EvviZo
 		{
 			get
 			{
-				RadioButton result = this.kpg;
+				RadioButton result = this._rbtn_multi_payment_cashall;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.K7);
-				bool flag = this.kpg != null;
+				bool flag = this._rbtn_multi_payment_cashall != null;
 				if (flag)
 				{
-					this.kpg.CheckedChanged -= value2;
+					this._rbtn_multi_payment_cashall.CheckedChanged -= value2;
 				}
-				this.kpg = value;
-				bool flag2 = this.kpg != null;
+				this._rbtn_multi_payment_cashall = value;
+				bool flag2 = this._rbtn_multi_payment_cashall != null;
 				if (flag2)
 				{
-					this.kpg.CheckedChanged += value2;
+					this._rbtn_multi_payment_cashall.CheckedChanged += value2;
 				}
 			}
 		}
@@ -1190,23 +1190,23 @@ namespace EvviZo
 		{
 			get
 			{
-				RadioButton result = this.kph;
+				RadioButton result = this._rbtn_multi_payment_none;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kh);
-				bool flag = this.kph != null;
+				bool flag = this._rbtn_multi_payment_none != null;
 				if (flag)
 				{
-					this.kph.CheckedChanged -= value2;
+					this._rbtn_multi_payment_none.CheckedChanged -= value2;
 				}
-				this.kph = value;
-				bool flag2 = this.kph != null;
+				this._rbtn_multi_payment_none = value;
+				bool flag2 = this._rbtn_multi_payment_none != null;
 				if (flag2)
 				{
-					this.kph.CheckedChanged += value2;
+					this._rbtn_multi_payment_none.CheckedChanged += value2;
 				}
 			}
 		}
@@ -1215,13 +1215,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kpi;
+				Panel result = this._pnl_multi_deposit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpi = value;
+				this._pnl_multi_deposit = value;
 			}
 		}
 
@@ -1229,13 +1229,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpj;
+				Label result = this._Label73;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpj = value;
+				this._Label73 = value;
 			}
 		}
 
@@ -1243,23 +1243,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpk;
+				Label result = this._lbl_multi_open_depositedit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.qm);
-				bool flag = this.kpk != null;
+				bool flag = this._lbl_multi_open_depositedit != null;
 				if (flag)
 				{
-					this.kpk.Click -= value2;
+					this._lbl_multi_open_depositedit.Click -= value2;
 				}
-				this.kpk = value;
-				bool flag2 = this.kpk != null;
+				this._lbl_multi_open_depositedit = value;
+				bool flag2 = this._lbl_multi_open_depositedit != null;
 				if (flag2)
 				{
-					this.kpk.Click += value2;
+					this._lbl_multi_open_depositedit.Click += value2;
 				}
 			}
 		}
@@ -1268,13 +1268,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpl;
+				Label result = this._lbl_multi_deposit_apply;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpl = value;
+				this._lbl_multi_deposit_apply = value;
 			}
 		}
 
@@ -1282,13 +1282,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpm;
+				Label result = this._Label74;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpm = value;
+				this._Label74 = value;
 			}
 		}
 
@@ -1296,13 +1296,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Panel result = this.kpn;
+				Panel result = this._pnl_multi_deposit_edit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpn = value;
+				this._pnl_multi_deposit_edit = value;
 			}
 		}
 
@@ -1310,23 +1310,23 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpo;
+				Label result = this._lbl_multi_close_depositedit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.qP);
-				bool flag = this.kpo != null;
+				bool flag = this._lbl_multi_close_depositedit != null;
 				if (flag)
 				{
-					this.kpo.Click -= value2;
+					this._lbl_multi_close_depositedit.Click -= value2;
 				}
-				this.kpo = value;
-				bool flag2 = this.kpo != null;
+				this._lbl_multi_close_depositedit = value;
+				bool flag2 = this._lbl_multi_close_depositedit != null;
 				if (flag2)
 				{
-					this.kpo.Click += value2;
+					this._lbl_multi_close_depositedit.Click += value2;
 				}
 			}
 		}
@@ -1335,13 +1335,13 @@ namespace EvviZo
 		{
 			get
 			{
-				Label result = this.kpp;
+				Label result = this._Label75;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpp = value;
+				this._Label75 = value;
 			}
 		}
 
@@ -1349,13 +1349,13 @@ namespace EvviZo
 		{
 			get
 			{
-				GroupBox result = this.kpq;
+				GroupBox result = this._gbx_multi_deposit;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				this.kpq = value;
+				this._gbx_multi_deposit = value;
 			}
 		}
 
@@ -1363,23 +1363,23 @@ namespace EvviZo
 		{
 			get
 			{
-				RadioButton result = this.kpr;
+				RadioButton result = this._rbtn_multi_deposit_payoff;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.K9);
-				bool flag = this.kpr != null;
+				bool flag = this._rbtn_multi_deposit_payoff != null;
 				if (flag)
 				{
-					this.kpr.CheckedChanged -= value2;
+					this._rbtn_multi_deposit_payoff.CheckedChanged -= value2;
 				}
-				this.kpr = value;
-				bool flag2 = this.kpr != null;
+				this._rbtn_multi_deposit_payoff = value;
+				bool flag2 = this._rbtn_multi_deposit_payoff != null;
 				if (flag2)
 				{
-					this.kpr.CheckedChanged += value2;
+					this._rbtn_multi_deposit_payoff.CheckedChanged += value2;
 				}
 			}
 		}
@@ -1388,23 +1388,23 @@ namespace EvviZo
 		{
 			get
 			{
-				RadioButton result = this.kps;
+				RadioButton result = this._rbtn_multi_deposit_usepart;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kx);
-				bool flag = this.kps != null;
+				bool flag = this._rbtn_multi_deposit_usepart != null;
 				if (flag)
 				{
-					this.kps.CheckedChanged -= value2;
+					this._rbtn_multi_deposit_usepart.CheckedChanged -= value2;
 				}
-				this.kps = value;
-				bool flag2 = this.kps != null;
+				this._rbtn_multi_deposit_usepart = value;
+				bool flag2 = this._rbtn_multi_deposit_usepart != null;
 				if (flag2)
 				{
-					this.kps.CheckedChanged += value2;
+					this._rbtn_multi_deposit_usepart.CheckedChanged += value2;
 				}
 			}
 		}
@@ -1413,23 +1413,23 @@ namespace EvviZo
 		{
 			get
 			{
-				RadioButton result = this.kpt;
+				RadioButton result = this._rbtn_multi_deposit_none_use;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler value2 = new EventHandler(this.Kc);
-				bool flag = this.kpt != null;
+				bool flag = this._rbtn_multi_deposit_none_use != null;
 				if (flag)
 				{
-					this.kpt.CheckedChanged -= value2;
+					this._rbtn_multi_deposit_none_use.CheckedChanged -= value2;
 				}
-				this.kpt = value;
-				bool flag2 = this.kpt != null;
+				this._rbtn_multi_deposit_none_use = value;
+				bool flag2 = this._rbtn_multi_deposit_none_use != null;
 				if (flag2)
 				{
-					this.kpt.CheckedChanged += value2;
+					this._rbtn_multi_deposit_none_use.CheckedChanged += value2;
 				}
 			}
 		}
@@ -1438,7 +1438,7 @@ namespace EvviZo
 		{
 			get
 			{
-				TextBox result = this.kpu;
+				TextBox result = this._tbx_multi_deposit_apply;
 				return result;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -1447,20 +1447,20 @@ namespace EvviZo
 				EventHandler value2 = new EventHandler(this.Kb);
 				EventHandler value3 = new EventHandler(this.KF);
 				EventHandler value4 = new EventHandler(this.KQ);
-				bool flag = this.kpu != null;
+				bool flag = this._tbx_multi_deposit_apply != null;
 				if (flag)
 				{
-					this.kpu.Leave -= value2;
-					this.kpu.Enter -= value3;
-					this.kpu.TextChanged -= value4;
+					this._tbx_multi_deposit_apply.Leave -= value2;
+					this._tbx_multi_deposit_apply.Enter -= value3;
+					this._tbx_multi_deposit_apply.TextChanged -= value4;
 				}
-				this.kpu = value;
-				bool flag2 = this.kpu != null;
+				this._tbx_multi_deposit_apply = value;
+				bool flag2 = this._tbx_multi_deposit_apply != null;
 				if (flag2)
 				{
-					this.kpu.Leave += value2;
-					this.kpu.Enter += value3;
-					this.kpu.TextChanged += value4;
+					this._tbx_multi_deposit_apply.Leave += value2;
+					this._tbx_multi_deposit_apply.Enter += value3;
+					this._tbx_multi_deposit_apply.TextChanged += value4;
 				}
 			}
 		}

@@ -49,7 +49,7 @@ namespace EvviZo
 		// ActiveCheckBox2 (_cbx_multi_auto_print CheckedChanged): while the spec sheets print with the payment, their print button is not needed.
 		private void Kt(object sender, EventArgs e)
 		{
-			koz.Enabled = !knq.Checked;
+			_btn_multi_print_specsheet.Enabled = !_cbx_multi_auto_print.Checked;
 		}
 
 		// ClearButton (_btn_multi_point Click)
@@ -73,7 +73,7 @@ namespace EvviZo
 		// NewButton (_btn_multi_paydate Click): the calendar under the account date.
 		private void Kr(object sender, EventArgs e)
 		{
-			SetTextBox_DateTime(kot);
+			SetTextBox_DateTime(_tbx_multi_account_date);
 		}
 
 		// EditButton (_btn_multi_pay Click)
@@ -177,15 +177,15 @@ namespace EvviZo
 		// AccountButton1 (_btn_multi_next_prev Click): between the pets' spec sheets and their insurance.
 		private void q4(object sender, EventArgs e)
 		{
-			knr.Visible = !knr.Visible;
-			kns.Visible = !knr.Visible;
+			_pnl_multi_spec_sheet.Visible = !_pnl_multi_spec_sheet.Visible;
+			_pnl_multi_ins.Visible = !_pnl_multi_spec_sheet.Visible;
 		}
 
 		// AccountRadioButton1 (_rbtn_pet_multi CheckedChanged): the accounts of all the pets together.
 		private void qu(object sender, EventArgs e)
 		{
-			kul = kqo.Checked;
-			knp.Visible = kul;
+			kul = _rbtn_pet_multi.Checked;
+			_pnl_multi.Visible = kul;
 			OnRefreshEvent(sender, e);
 		}
 
@@ -217,7 +217,7 @@ namespace EvviZo
 		// the chosen sheet's is on the screen.
 		private void br(object sender, EventArgs e)
 		{
-			int index = krh.SelectedIndex;
+			int index = _cbbx_specselect_edit_disp.SelectedIndex;
 			if (index < 0 || index >= kui.Count)
 			{
 				return;
@@ -254,35 +254,35 @@ namespace EvviZo
 		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Leave): a changed diagnosis goes into the insurance data.
 		private void KS(object sender, EventArgs e)
 		{
-			if (krj.Text == kwc)
+			if (_tbx_diagnosis1_anicom_ipet_disp.Text == kwc)
 			{
 				return;
 			}
-			kuf.diagnosis1 = krj.Text;
-			_tbx_diagnosis1_anicom_ipet.Text = krj.Text;
+			kuf.diagnosis1 = _tbx_diagnosis1_anicom_ipet_disp.Text;
+			_tbx_diagnosis1_anicom_ipet.Text = _tbx_diagnosis1_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Enter): the text before the edit.
 		private void KM(object sender, EventArgs e)
 		{
-			kwc = krj.Text;
+			kwc = _tbx_diagnosis1_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Leave)
 		private void K2(object sender, EventArgs e)
 		{
-			if (krk.Text == kwc)
+			if (_tbx_diagnosis2_anicom_ipet_disp.Text == kwc)
 			{
 				return;
 			}
-			kuf.diagnosis2 = krk.Text;
-			_tbx_diagnosis2_anicom_ipet.Text = krk.Text;
+			kuf.diagnosis2 = _tbx_diagnosis2_anicom_ipet_disp.Text;
+			_tbx_diagnosis2_anicom_ipet.Text = _tbx_diagnosis2_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Enter)
 		private void KE(object sender, EventArgs e)
 		{
-			kwc = krk.Text;
+			kwc = _tbx_diagnosis2_anicom_ipet_disp.Text;
 		}
 
 		// AccountButton3 (_btn_print_specsheet_setting_only Click)
@@ -541,7 +541,7 @@ namespace EvviZo
 		// the amounts of the pets' accounts again.
 		private void wms()
 		{
-			OnRefreshEvent(kpf, EventArgs.Empty);
+			OnRefreshEvent(_cbbx_multi_payment_creditcardcorp, EventArgs.Empty);
 		}
 
 		// cb (current balance)
@@ -745,10 +745,10 @@ namespace EvviZo
 		private Control uyd { get { return _lbl_remain_result; } }
 		private Control uyk { get { throw new NotSupportedException("FormAccount.uyk"); } }
 		private Control x1 { get { throw new NotSupportedException("FormAccount.x1"); } }
-		private Control xI { get { return kqp; } }
-		private Control xU { get { return kqg; } }
-		private Control xY { get { return kqq; } }
-		private Control xp { get { return kqj; } }
+		private Control xI { get { return _lbl_multi_payment_edit; } }
+		private Control xU { get { return _lbl_multi_payment; } }
+		private Control xY { get { return _lbl_multi_payment_edit_cap; } }
+		private Control xp { get { return _lbl_multi_payment_title; } }
 		private Control xv { get { return _tbx_payback_withdrawal_amount; } }
 
 		// The names FormAccount.Accessors gives the fields of the print setting forms, the FormHiding
