@@ -1109,7 +1109,7 @@ namespace EvviZo
         {
             try
             {
-                m_EkarteAccount.sge(sql_cmd, now_str);
+                m_EkarteAccount.SaveAccount(sql_cmd, now_str);
             }
             catch (Exception ex)
             {

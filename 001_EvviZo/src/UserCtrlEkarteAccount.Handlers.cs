@@ -25,7 +25,7 @@ namespace EvviZo
 		private string _beforeDiscountText = "";
 
 		// 発症日 (tbx_onsetdate1_pf, tbx_onsetdate2_pf の Leave): 日付に直し、日付でなければ知らせて元に戻す
-		private void vZ(object sender, EventArgs e)
+		private void tbx_onsetdate_pf_Leave(object sender, EventArgs e)
 		{
 			TextBox box = (TextBox)sender;
 			if (box.Text != "" && Operators.CompareString(box.Text, this._beforeOnsetDateText, false) != 0)
@@ -43,7 +43,7 @@ namespace EvviZo
 		}
 
 		// 前回の病名 (ペット保険の一つ目): このペットの前の明細書の病名と発症日
-		private void xu(object sender, EventArgs e)
+		private void btn_do_last_diag1_pf_Click(object sender, EventArgs e)
 		{
 			DataTable last = GetLastSpec(this._settings.w, this._specId);
 			if (last.Rows.Count > 0)
@@ -54,24 +54,24 @@ namespace EvviZo
 		}
 
 		// 病名 (tbx_diagnosis1_pf, tbx_diagnosis2_pf の Leave)
-		private void qh(object sender, EventArgs e)
+		private void tbx_diagnosis_pf_Leave(object sender, EventArgs e)
 		{
 			this.CommitSpecText((TextBox)sender, this._beforeDiagnosisText);
 		}
 
 		// 発症日に今日・昨日を入れる
-		private void c9(object sender, EventArgs e)
+		private void btn_set_today1_Click(object sender, EventArgs e)
 		{
 			this.SetSpecText(this.tbx_onsetdate1_pf, DateAndTime.Today.ToString("yyyy/MM/dd"));
 		}
 
-		private void cw(object sender, EventArgs e)
+		private void btn_set_yesterday1_Click(object sender, EventArgs e)
 		{
 			this.SetSpecText(this.tbx_onsetdate1_pf, DateAndTime.Today.AddDays(-1).ToString("yyyy/MM/dd"));
 		}
 
 		// 病名の一覧から選ぶ (ペット保険の一つ目)
-		private void x4(object sender, EventArgs e)
+		private void btn_diagnosis1_pf_Click(object sender, EventArgs e)
 		{
 			TextBox tbx = this.tbx_diagnosis1_pf;
 			string before = tbx.Text;
@@ -80,26 +80,26 @@ namespace EvviZo
 		}
 
 		// 発症日のカレンダー (一つ目)
-		private void xP(object sender, EventArgs e)
+		private void btn_onsetdate1_calender_Click(object sender, EventArgs e)
 		{
 			this.ShowCalendar(this.tbx_onsetdate1_pf);
 		}
 
-		private void e(object sender, MouseEventArgs e)
+		private void c1fg_spec_detail_MouseDown(object sender, MouseEventArgs e)
 		{
 		}
 
-		private void ce(object sender, EventArgs e)
+		private void c1fg_spec_detail_DoubleClick(object sender, EventArgs e)
 		{
 		}
 
-		private void b(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
+		private void c1fg_spec_detail_BeforeDoubleClick(object sender, C1.Win.C1FlexGrid.BeforeMouseDownEventArgs e)
 		{
 		}
 
 		// 明細の入力 (c1fg_spec_detail の AfterEdit): 数でないものは元に戻し、負の金額には確認を取り、変わっていれば
 		// ロックを取って編集を知らせる
-		private void sge(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		private void c1fg_spec_detail_AfterEdit(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
 		{
 			if (!this.ValidateEditCell(sender, e))
 			{
@@ -120,7 +120,7 @@ namespace EvviZo
 		}
 
 		// 選んだ明細を消す (明細の組 = 一列目をまとめた行)
-		private void c7(object sender, EventArgs e)
+		private void btn_del_select_Click(object sender, EventArgs e)
 		{
 			C1FlexGrid grid = this.c1fg_spec_detail;
 			if (grid.Row < grid.Rows.Fixed || !this.TryLockSpec())
@@ -136,13 +136,13 @@ namespace EvviZo
 		}
 
 		// 料金の検索 (tbx_search の Enter): 入力の全体を選ぶ
-		private void xI(object sender, EventArgs e)
+		private void tbx_search_Enter(object sender, EventArgs e)
 		{
 			this.tbx_search.SelectAll();
 		}
 
 		// 料金の検索 (KeyDown): Enter と↓で料金の一覧へ
-		private void r(object sender, KeyEventArgs e)
+		private void tbx_search_KeyDown(object sender, KeyEventArgs e)
 		{
 			if (e.KeyCode == Keys.Enter || e.KeyCode == Keys.Down)
 			{
@@ -152,14 +152,14 @@ namespace EvviZo
 		}
 
 		// 料金の検索 (TextChanged): 選べる料金のうち名前に入力を含むもの、空なら選べる料金の全て
-		private void xZ(object sender, EventArgs e)
+		private void tbx_search_TextChanged(object sender, EventArgs e)
 		{
 			this._pickedRows = FindFees(this._ryokinTable.Select("pick_flg = 1"), this.tbx_search.Text.Trim());
 			this.a(this._pickedRows);
 		}
 
 		// 写した明細の貼り付け
-		private void xf(object sender, EventArgs e)
+		private void btn_paste_spec_Click(object sender, EventArgs e)
 		{
 			if (this.TryLockSpec() && PasteDetails(this, this.c1fg_spec_detail, this._karteNo, this.DiagnosisBoxes()))
 			{
@@ -168,7 +168,7 @@ namespace EvviZo
 		}
 
 		// 前回の明細
-		private void xk(object sender, EventArgs e)
+		private void btn_do_lastspec_Click(object sender, EventArgs e)
 		{
 			if (this.TryLockSpec() && AddLastSpec(this, this.c1fg_spec_detail, this._settings.w, this._specId, this._karteNo, this.lbl_pet_name.Text, this.DiagnosisBoxes()))
 			{
@@ -177,14 +177,14 @@ namespace EvviZo
 		}
 
 		// 料金の一覧とセットの一覧を切り替える
-		private void xY(object sender, EventArgs e)
+		private void btn_setspec_Click(object sender, EventArgs e)
 		{
 			this.pnl_set_contents.Visible = !this.pnl_set_contents.Visible;
 			this.pnl_contentslist.Visible = !this.pnl_set_contents.Visible;
 		}
 
 		// 料金の一覧のツールチップ (MouseEnterCell): マウスの下の料金に詳細コメントがあれば出す (明細の一覧と同じ形)
-		private void g(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
+		private void c1fg_contents_MouseEnterCell(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
 		{
 			C1FlexGrid grid = (C1FlexGrid)sender;
 			int index = grid.MouseRow - grid.Rows.Fixed;
@@ -207,13 +207,13 @@ namespace EvviZo
 		}
 
 		// 料金の一覧で選んだ料金を明細に足す (MouseDoubleClick)
-		private void __n7902699be42c8a8e46fbbb45(object sender, MouseEventArgs e)
+		private void c1fg_contents_MouseDoubleClick(object sender, MouseEventArgs e)
 		{
 			this.AddSelectedContent();
 		}
 
 		// 料金の一覧 (KeyDown): Enter で選んだ料金を明細に足す
-		private void H(object sender, KeyEventArgs e)
+		private void c1fg_contents_KeyDown(object sender, KeyEventArgs e)
 		{
 			if (e.KeyCode == Keys.Enter)
 			{
@@ -223,7 +223,7 @@ namespace EvviZo
 		}
 
 		// 料金の一覧 (BeforeSelChange): 選ぶ行が変わる前にツールチップを消す (w.SalesEntryForm の明細の一覧と同じ)
-		private void w(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
+		private void c1fg_contents_BeforeSelChange(object sender, C1.Win.C1FlexGrid.RangeEventArgs e)
 		{
 			if (this._contentsTooltip != null)
 			{
@@ -232,23 +232,23 @@ namespace EvviZo
 		}
 
 		// 料金名の出し方 (1 通常・2 補足・3 両方; DialogRyokinDispType と同じ番号): 選んだ方で一覧を出し直す
-		private void xp(object sender, EventArgs e)
+		private void rbtn_disp_both_CheckedChanged(object sender, EventArgs e)
 		{
 			this.SetDisplayMode(this.rbtn_disp_both, 3);
 		}
 
-		private void xo(object sender, EventArgs e)
+		private void rbtn_disp_supplement_CheckedChanged(object sender, EventArgs e)
 		{
 			this.SetDisplayMode(this.rbtn_disp_supplement, 2);
 		}
 
-		private void x5(object sender, EventArgs e)
+		private void rbtn_disp_normal_CheckedChanged(object sender, EventArgs e)
 		{
 			this.SetDisplayMode(this.rbtn_disp_normal, 1);
 		}
 
 		// セットの一覧で選んだセットの料金を明細に足す (DoubleClick)
-		private void xn(object sender, EventArgs e)
+		private void c1fg_specset_DoubleClick(object sender, EventArgs e)
 		{
 			C1FlexGrid grid = this.c1fg_specset;
 			if (grid.Row >= grid.Rows.Fixed)
@@ -258,24 +258,24 @@ namespace EvviZo
 		}
 
 		// 明細の写し
-		private void c8(object sender, EventArgs e)
+		private void btn_copy_spec_detail_Click(object sender, EventArgs e)
 		{
 			CopyDetails(this, this.c1fg_spec_detail, this._karteNo, this._account, this.lbl_pet_name.Text, this.DiagnosisBoxes());
 		}
 
-		private void cb(object sender, EventArgs e)
+		private void tbx_discount_by_spec_TextChanged(object sender, EventArgs e)
 		{
 		}
 
 		// 明細書ごとの値引 (MouseDown): 全体を選ぶ
-		private void h(object sender, MouseEventArgs e)
+		private void tbx_discount_by_spec_MouseDown(object sender, MouseEventArgs e)
 		{
 			this.tbx_discount_by_spec.SelectAll();
 		}
 
 		// 明細書ごとの値引 (Leave): 明細の値引と同じ形に直す (率は % つきで 100 まで、金額は正の数); 数でなければ
 		// 知らせて元に戻す
-		private void cF(object sender, EventArgs e)
+		private void tbx_discount_by_spec_Leave(object sender, EventArgs e)
 		{
 			string discountText = this.tbx_discount_by_spec.Text;
 			if (discountText.EndsWith("%"))
@@ -304,13 +304,13 @@ namespace EvviZo
 		}
 
 		// 明細書ごとの値引 (Enter): 入る前の値
-		private void cg(object sender, EventArgs e)
+		private void tbx_discount_by_spec_Enter(object sender, EventArgs e)
 		{
 			this._beforeDiscountText = this.tbx_discount_by_spec.Text;
 		}
 
 		// 明細書ごとの値引の方法: 金額と率 (% つき、100 まで) を切り替える
-		private void cQ(object sender, EventArgs e)
+		private void btn_change_discount_by_spec_Click(object sender, EventArgs e)
 		{
 			string discountText = this.tbx_discount_by_spec.Text;
 			if (discountText == "")
@@ -321,7 +321,7 @@ namespace EvviZo
 		}
 
 		// 前回の病名 (アニコム・iPet): 前の明細書の二つの病名
-		private void xl(object sender, EventArgs e)
+		private void btn_do_last_diag_anicom_ipet_Click(object sender, EventArgs e)
 		{
 			DataTable last = GetLastSpec(this._settings.w, this._specId);
 			if (last.Rows.Count > 0)
@@ -332,7 +332,7 @@ namespace EvviZo
 		}
 
 		// 病名の一覧から選ぶ (アニコム・iPet の二つ)
-		private void xC(object sender, EventArgs e)
+		private void btn_diagnosis_Click(object sender, EventArgs e)
 		{
 			TextBox tbx1 = this.tbx_diagnosis1_anicom_ipet;
 			TextBox tbx2 = this.tbx_diagnosis2_anicom_ipet;
@@ -344,39 +344,39 @@ namespace EvviZo
 		}
 
 		// 病名 (アニコム・iPet の二つ目の Leave)
-		private void cq(object sender, EventArgs e)
+		private void tbx_diagnosis2_anicom_ipet_Leave(object sender, EventArgs e)
 		{
 			this.CommitSpecText(this.tbx_diagnosis2_anicom_ipet, this._beforeDiagnosisText);
 		}
 
 		// 病名 (アニコム・iPet の二つ目の Enter): 入る前の値
-		private void cz(object sender, EventArgs e)
+		private void tbx_diagnosis2_anicom_ipet_Enter(object sender, EventArgs e)
 		{
 			this._beforeDiagnosisText = this.tbx_diagnosis2_anicom_ipet.Text;
 		}
 
-		private void cK(object sender, EventArgs e)
+		private void tbx_diagnosis2_anicom_ipet_TextChanged(object sender, EventArgs e)
 		{
 		}
 
 		// 病名 (アニコム・iPet の一つ目の Leave)
-		private void cH(object sender, EventArgs e)
+		private void tbx_diagnosis1_anicom_ipet_Leave(object sender, EventArgs e)
 		{
 			this.CommitSpecText(this.tbx_diagnosis1_anicom_ipet, this._beforeDiagnosisText);
 		}
 
 		// 病名 (アニコム・iPet の一つ目の Enter): 入る前の値
-		private void cG(object sender, EventArgs e)
+		private void tbx_diagnosis1_anicom_ipet_Enter(object sender, EventArgs e)
 		{
 			this._beforeDiagnosisText = this.tbx_diagnosis1_anicom_ipet.Text;
 		}
 
-		private void cr(object sender, EventArgs e)
+		private void tbx_diagnosis1_anicom_ipet_TextChanged(object sender, EventArgs e)
 		{
 		}
 
 		// 前回の病名 (ペット保険の二つ目)
-		private void xm(object sender, EventArgs e)
+		private void btn_do_last_diag2_pf_Click(object sender, EventArgs e)
 		{
 			DataTable last = GetLastSpec(this._settings.w, this._specId);
 			if (last.Rows.Count > 0)
@@ -387,18 +387,18 @@ namespace EvviZo
 		}
 
 		// 発症日に今日・昨日を入れる (二つ目)
-		private void cc(object sender, EventArgs e)
+		private void btn_set_today2_Click(object sender, EventArgs e)
 		{
 			this.SetSpecText(this.tbx_onsetdate2_pf, DateAndTime.Today.ToString("yyyy/MM/dd"));
 		}
 
-		private void cx(object sender, EventArgs e)
+		private void btn_set_yesterday2_Click(object sender, EventArgs e)
 		{
 			this.SetSpecText(this.tbx_onsetdate2_pf, DateAndTime.Today.AddDays(-1).ToString("yyyy/MM/dd"));
 		}
 
 		// 病名の一覧から選ぶ (ペット保険の二つ目)
-		private void xi(object sender, EventArgs e)
+		private void btn_diagnosis2_pf_Click(object sender, EventArgs e)
 		{
 			TextBox tbx = this.tbx_diagnosis2_pf;
 			string before = tbx.Text;

@@ -110,12 +110,12 @@ namespace EvviZo
 
 		// c1fg_spec_detail (the details' KeyDownEdit): the keys are checked by KeyPressEdit; nothing shows more to do here (the
 		// account dialog's twin is empty too).
-		private void a(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
+		private void c1fg_spec_detail_KeyDownEdit(object sender, C1.Win.C1FlexGrid.KeyEditEventArgs e)
 		{
 		}
 
 		// frm_item (the category's item drop-down closed): the fees of the item chosen (-1: closed without a choice).
-		private void a(object sender, FormClosedEventArgs e)
+		private void frm_item_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			this.SelectRyokinBySort(this._selectedCategory, Conversions.ToInteger(this.frm_item.ret));
 		}
@@ -127,13 +127,13 @@ namespace EvviZo
 		}
 
 		// CreateContentsTooltip (the fee list's tool tip Popup): shown only over a fee, as the tool tips of the lists elsewhere.
-		private void sgk(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		private void ContentsTooltip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			e.Cancel = this.c1fg_contents.MouseRow < this.c1fg_contents.Rows.Fixed;
 		}
 
 		// CreateDetailTooltip (the details' tool tip Popup)
-		private void sgl(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		private void DetailTooltip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
 			e.Cancel = this.c1fg_spec_detail.MouseRow < this.c1fg_spec_detail.Rows.Fixed;
 		}
@@ -166,9 +166,9 @@ namespace EvviZo
 		// DialogEkarteTreatAndPs.SaveAccount (saves the account with the treatment): what a spec and its details write (the
 		// columns and statements of TBL_SPEC and TBL_SPEC_DETAIL) no piece shows; FormAccount's own save (SaveAccount)
 		// is left the same way. The treatment dialog's OK shows the failure and commits nothing.
-		internal void sge(SqlCommand sql_cmd, string now_str)
+		internal void SaveAccount(SqlCommand sql_cmd, string now_str)
 		{
-			throw new NotSupportedException("UserCtrlEkarteAccount.sge");
+			throw new NotSupportedException("UserCtrlEkarteAccount.SaveAccount");
 		}
 
 		// DialogEkarteTreatAndPs.btn_ok_Click (may the treatment be saved with the account): the spec's lock, as before any edit.

@@ -612,7 +612,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(c8);
+                EventHandler handler = new EventHandler(btn_copy_spec_detail_Click);
                 if ((_btn_copy_spec_detail != null))
                 {
                     _btn_copy_spec_detail.Click -= handler;
@@ -661,10 +661,10 @@ namespace EvviZo
             set
             {
                 KeyPressEventHandler keyPressHandler = new KeyPressEventHandler(tbx_discount_by_spec_KeyPress);
-                EventHandler textChangedHandler = new EventHandler(cb);
-                MouseEventHandler mouseDownHandler = new MouseEventHandler(h);
-                EventHandler leaveHandler = new EventHandler(cF);
-                EventHandler enterHandler = new EventHandler(cg);
+                EventHandler textChangedHandler = new EventHandler(tbx_discount_by_spec_TextChanged);
+                MouseEventHandler mouseDownHandler = new MouseEventHandler(tbx_discount_by_spec_MouseDown);
+                EventHandler leaveHandler = new EventHandler(tbx_discount_by_spec_Leave);
+                EventHandler enterHandler = new EventHandler(tbx_discount_by_spec_Enter);
                 if ((_tbx_discount_by_spec != null))
                 {
                     _tbx_discount_by_spec.KeyPress -= keyPressHandler;
@@ -694,7 +694,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(cQ);
+                EventHandler handler = new EventHandler(btn_change_discount_by_spec_Click);
                 if ((_btn_change_discount_by_spec != null))
                 {
                     _btn_change_discount_by_spec.Click -= handler;
@@ -755,7 +755,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xl);
+                EventHandler handler = new EventHandler(btn_do_last_diag_anicom_ipet_Click);
                 if ((_btn_do_last_diag_anicom_ipet != null))
                 {
                     _btn_do_last_diag_anicom_ipet.Click -= handler;
@@ -777,7 +777,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xC);
+                EventHandler handler = new EventHandler(btn_diagnosis_Click);
                 if ((_btn_diagnosis != null))
                 {
                     _btn_diagnosis.Click -= handler;
@@ -799,9 +799,9 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler leaveHandler = new EventHandler(cq);
-                EventHandler enterHandler = new EventHandler(cz);
-                EventHandler textChangedHandler = new EventHandler(cK);
+                EventHandler leaveHandler = new EventHandler(tbx_diagnosis2_anicom_ipet_Leave);
+                EventHandler enterHandler = new EventHandler(tbx_diagnosis2_anicom_ipet_Enter);
+                EventHandler textChangedHandler = new EventHandler(tbx_diagnosis2_anicom_ipet_TextChanged);
                 if ((_tbx_diagnosis2_anicom_ipet != null))
                 {
                     _tbx_diagnosis2_anicom_ipet.Leave -= leaveHandler;
@@ -827,9 +827,9 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler leaveHandler = new EventHandler(cH);
-                EventHandler enterHandler = new EventHandler(cG);
-                EventHandler textChangedHandler = new EventHandler(cr);
+                EventHandler leaveHandler = new EventHandler(tbx_diagnosis1_anicom_ipet_Leave);
+                EventHandler enterHandler = new EventHandler(tbx_diagnosis1_anicom_ipet_Enter);
+                EventHandler textChangedHandler = new EventHandler(tbx_diagnosis1_anicom_ipet_TextChanged);
                 if ((_tbx_diagnosis1_anicom_ipet != null))
                 {
                     _tbx_diagnosis1_anicom_ipet.Leave -= leaveHandler;
@@ -881,7 +881,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xm);
+                EventHandler handler = new EventHandler(btn_do_last_diag2_pf_Click);
                 if ((_btn_do_last_diag2_pf != null))
                 {
                     _btn_do_last_diag2_pf.Click -= handler;
@@ -903,7 +903,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler leaveHandler = new EventHandler(qh);
+                EventHandler leaveHandler = new EventHandler(tbx_diagnosis_pf_Leave);
                 EventHandler enterHandler = new EventHandler(tbx_diagnosis_pf_Enter);
                 if ((_tbx_diagnosis2_pf != null))
                 {
@@ -928,7 +928,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(cc);
+                EventHandler handler = new EventHandler(btn_set_today2_Click);
                 if ((_btn_set_today2 != null))
                 {
                     _btn_set_today2.Click -= handler;
@@ -950,7 +950,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(cx);
+                EventHandler handler = new EventHandler(btn_set_yesterday2_Click);
                 if ((_btn_set_yesterday2 != null))
                 {
                     _btn_set_yesterday2.Click -= handler;
@@ -972,7 +972,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xi);
+                EventHandler handler = new EventHandler(btn_diagnosis2_pf_Click);
                 if ((_btn_diagnosis2_pf != null))
                 {
                     _btn_diagnosis2_pf.Click -= handler;
@@ -1042,7 +1042,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler leaveHandler = new EventHandler(vZ);
+                EventHandler leaveHandler = new EventHandler(tbx_onsetdate_pf_Leave);
                 EventHandler enterHandler = new EventHandler(tbx_onsetdate_pf_Enter);
                 if ((_tbx_onsetdate2_pf != null))
                 {
@@ -1080,7 +1080,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xu);
+                EventHandler handler = new EventHandler(btn_do_last_diag1_pf_Click);
                 if ((_btn_do_last_diag1_pf != null))
                 {
                     _btn_do_last_diag1_pf.Click -= handler;
@@ -1102,7 +1102,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler leaveHandler = new EventHandler(qh);
+                EventHandler leaveHandler = new EventHandler(tbx_diagnosis_pf_Leave);
                 EventHandler enterHandler = new EventHandler(tbx_diagnosis_pf_Enter);
                 if ((_tbx_diagnosis1_pf != null))
                 {
@@ -1127,7 +1127,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(c9);
+                EventHandler handler = new EventHandler(btn_set_today1_Click);
                 if ((_btn_set_today1 != null))
                 {
                     _btn_set_today1.Click -= handler;
@@ -1149,7 +1149,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(cw);
+                EventHandler handler = new EventHandler(btn_set_yesterday1_Click);
                 if ((_btn_set_yesterday1 != null))
                 {
                     _btn_set_yesterday1.Click -= handler;
@@ -1171,7 +1171,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(x4);
+                EventHandler handler = new EventHandler(btn_diagnosis1_pf_Click);
                 if ((_btn_diagnosis1_pf != null))
                 {
                     _btn_diagnosis1_pf.Click -= handler;
@@ -1193,7 +1193,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xP);
+                EventHandler handler = new EventHandler(btn_onsetdate1_calender_Click);
                 if ((_btn_onsetdate1_calender != null))
                 {
                     _btn_onsetdate1_calender.Click -= handler;
@@ -1241,7 +1241,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler leaveHandler = new EventHandler(vZ);
+                EventHandler leaveHandler = new EventHandler(tbx_onsetdate_pf_Leave);
                 EventHandler enterHandler = new EventHandler(tbx_onsetdate_pf_Enter);
                 if ((_tbx_onsetdate1_pf != null))
                 {
@@ -1282,14 +1282,14 @@ namespace EvviZo
                 SortColEventHandler beforeSort = new SortColEventHandler(c1fg_spec_detail_BeforeSort);
                 RowColEventHandler mouseLeaveCell = new RowColEventHandler(c1fg_spec_detail_MouseLeaveCell);
                 RowColEventHandler mouseEnterCell = new RowColEventHandler(c1fg_spec_detail_MouseEnterCell);
-                MouseEventHandler mouseDown = new MouseEventHandler(e);
-                EventHandler doubleClick = new EventHandler(ce);
-                BeforeMouseDownEventHandler beforeDoubleClick = new BeforeMouseDownEventHandler(b);
-                RowColEventHandler afterEdit = new RowColEventHandler(sge);
+                MouseEventHandler mouseDown = new MouseEventHandler(c1fg_spec_detail_MouseDown);
+                EventHandler doubleClick = new EventHandler(c1fg_spec_detail_DoubleClick);
+                BeforeMouseDownEventHandler beforeDoubleClick = new BeforeMouseDownEventHandler(c1fg_spec_detail_BeforeDoubleClick);
+                RowColEventHandler afterEdit = new RowColEventHandler(c1fg_spec_detail_AfterEdit);
                 EventHandler changeEdit = new EventHandler(c1fg_spec_detail_ChangeEdit);
                 RowColEventHandler startEdit = new RowColEventHandler(c1fg_spec_detail_StartEdit);
                 KeyPressEditEventHandler keyPressEdit = new KeyPressEditEventHandler(c1fg_spec_detail_KeyPressEdit);
-                KeyEditEventHandler keyDownEdit = new KeyEditEventHandler(a);
+                KeyEditEventHandler keyDownEdit = new KeyEditEventHandler(c1fg_spec_detail_KeyDownEdit);
                 DragRowColEventHandler afterDragRow = new DragRowColEventHandler(c1fg_spec_detail_AfterDragRow);
                 DragRowColEventHandler beforeDragRow = new DragRowColEventHandler(c1fg_spec_detail_BeforeDragRow);
                 OwnerDrawCellEventHandler ownerDrawCell = new OwnerDrawCellEventHandler(c1fg_spec_detail_OwnerDrawCell);
@@ -1418,7 +1418,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(c7);
+                EventHandler handler = new EventHandler(btn_del_select_Click);
                 if ((_btn_del_select != null))
                 {
                     _btn_del_select.Click -= handler;
@@ -1501,9 +1501,9 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler enterHandler = new EventHandler(xI);
-                KeyEventHandler keyDownHandler = new KeyEventHandler(r);
-                EventHandler textChangedHandler = new EventHandler(xZ);
+                EventHandler enterHandler = new EventHandler(tbx_search_Enter);
+                KeyEventHandler keyDownHandler = new KeyEventHandler(tbx_search_KeyDown);
+                EventHandler textChangedHandler = new EventHandler(tbx_search_TextChanged);
                 if ((_tbx_search != null))
                 {
                     _tbx_search.Enter -= enterHandler;
@@ -1718,7 +1718,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xf);
+                EventHandler handler = new EventHandler(btn_paste_spec_Click);
                 if ((_btn_paste_spec != null))
                 {
                     _btn_paste_spec.Click -= handler;
@@ -1740,7 +1740,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xk);
+                EventHandler handler = new EventHandler(btn_do_lastspec_Click);
                 if ((_btn_do_lastspec != null))
                 {
                     _btn_do_lastspec.Click -= handler;
@@ -1762,7 +1762,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xY);
+                EventHandler handler = new EventHandler(btn_setspec_Click);
                 if ((_btn_setspec != null))
                 {
                     _btn_setspec.Click -= handler;
@@ -1798,10 +1798,10 @@ namespace EvviZo
             set
             {
                 RowColEventHandler mouseLeaveCell = new RowColEventHandler(c1fg_contents_MouseLeaveCell);
-                RowColEventHandler mouseEnterCell = new RowColEventHandler(this.g);
-                MouseEventHandler mouseDoubleClick = new MouseEventHandler(__n7902699be42c8a8e46fbbb45);
-                KeyEventHandler keyDown = new KeyEventHandler(H);
-                RangeEventHandler beforeSelChange = new RangeEventHandler(this.w);
+                RowColEventHandler mouseEnterCell = new RowColEventHandler(this.c1fg_contents_MouseEnterCell);
+                MouseEventHandler mouseDoubleClick = new MouseEventHandler(c1fg_contents_MouseDoubleClick);
+                KeyEventHandler keyDown = new KeyEventHandler(c1fg_contents_KeyDown);
+                RangeEventHandler beforeSelChange = new RangeEventHandler(this.c1fg_contents_BeforeSelChange);
                 if ((_c1fg_contents != null))
                 {
                     _c1fg_contents.MouseLeaveCell -= mouseLeaveCell;
@@ -1879,7 +1879,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xp);
+                EventHandler handler = new EventHandler(rbtn_disp_both_CheckedChanged);
                 if ((_rbtn_disp_both != null))
                 {
                     _rbtn_disp_both.CheckedChanged -= handler;
@@ -1901,7 +1901,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xo);
+                EventHandler handler = new EventHandler(rbtn_disp_supplement_CheckedChanged);
                 if ((_rbtn_disp_supplement != null))
                 {
                     _rbtn_disp_supplement.CheckedChanged -= handler;
@@ -1923,7 +1923,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(x5);
+                EventHandler handler = new EventHandler(rbtn_disp_normal_CheckedChanged);
                 if ((_rbtn_disp_normal != null))
                 {
                     _rbtn_disp_normal.CheckedChanged -= handler;
@@ -1958,7 +1958,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler handler = new EventHandler(xn);
+                EventHandler handler = new EventHandler(c1fg_specset_DoubleClick);
                 if ((_c1fg_specset != null))
                 {
                     _c1fg_specset.DoubleClick -= handler;
@@ -2243,7 +2243,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormClosedEventHandler handler = new FormClosedEventHandler(a);
+                FormClosedEventHandler handler = new FormClosedEventHandler(frm_item_FormClosed);
                 if ((this._frm_item != null))
                 {
                     this._frm_item.FormClosed -= handler;
@@ -3217,7 +3217,7 @@ namespace EvviZo
             superTooltip.AutomaticDelay = (500);
             superTooltip.AutoPopDelay = (7000);
             superTooltip.Font = (new Font("Meiryo UI", 8f, FontStyle.Regular));
-            superTooltip.Popup += this.sgk;
+            superTooltip.Popup += this.ContentsTooltip_Popup;
             this._contentsTooltip = superTooltip;
         }
         private void c1fg_contents_MouseLeaveCell(object sender, RowColEventArgs e)
@@ -3233,7 +3233,7 @@ namespace EvviZo
             superTooltip.AutomaticDelay = (500);
             superTooltip.AutoPopDelay = (7000);
             superTooltip.Font = (new Font("Meiryo UI", 8f, FontStyle.Regular));
-            superTooltip.Popup += this.sgl;
+            superTooltip.Popup += this.DetailTooltip_Popup;
             this._detailTooltip = superTooltip;
         }
         /// <summary>
