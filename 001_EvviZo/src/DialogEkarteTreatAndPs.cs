@@ -227,9 +227,9 @@ namespace EvviZo
         {
             if (m_use_account)
             {
-                if (!m_EkarteAccount.xld())
+                if (!m_EkarteAccount.CanEditSpec())
                     return;
-                if (!m_EkarteAccount.sgi())
+                if (!m_EkarteAccount.CheckDetailCount())
                     return;
             }
 
@@ -967,12 +967,12 @@ namespace EvviZo
                 if (code.StartsWith((string)global::g.kk.ztf()))
                 {
                     int set_id = Conversions.ToInteger(code);
-                    added = m_EkarteAccount.b(set_id, m_PetID);
+                    added = m_EkarteAccount.AddSet(set_id, m_PetID);
                 }
                 else
                 {
                     int count = dlg.cxh;
-                    added = m_EkarteAccount.a(code, m_PetID, count);
+                    added = m_EkarteAccount.AddRyokin(code, m_PetID, count);
                 }
                 RefreshAccount();
 

@@ -155,7 +155,7 @@ namespace EvviZo
 		private void tbx_search_TextChanged(object sender, EventArgs e)
 		{
 			this._pickedRows = FindFees(this._ryokinTable.Select("pick_flg = 1"), this.tbx_search.Text.Trim());
-			this.a(this._pickedRows);
+			this.ShowRyokinList(this._pickedRows);
 		}
 
 		// 写した明細の貼り付け
@@ -253,7 +253,7 @@ namespace EvviZo
 			C1FlexGrid grid = this.c1fg_specset;
 			if (grid.Row >= grid.Rows.Fixed)
 			{
-				this.b(Conversions.ToInteger(grid[grid.Row, "SET_ID"]), Conversions.ToString(this._settings.w));
+				this.AddSet(Conversions.ToInteger(grid[grid.Row, "SET_ID"]), Conversions.ToString(this._settings.w));
 			}
 		}
 
@@ -434,7 +434,7 @@ namespace EvviZo
 			if (radio.Checked)
 			{
 				this._displayMode = mode;
-				this.Z();
+				this.RefreshRyokinList();
 			}
 		}
 

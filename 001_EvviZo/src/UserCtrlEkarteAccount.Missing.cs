@@ -12,14 +12,8 @@ namespace EvviZo
 		// Members the other pieces of the class call; each names its callers. Those that throw
 		// NotSupportedException refuse the call.
 
-		// UserCtrlEkarteAccount (the constructor's designer call)
-		private void xkz()
-		{
-			InitializeComponent();
-		}
-
 		// LoadData: the karte's number and the pet's name, which the copy and the last spec hand on.
-		private void xlj()
+		private void ShowKarteAndPet()
 		{
 			this.lbl_karte_no.Text = this._karteNo;
 			this.lbl_pet_name.Text = this._settings.c;
@@ -27,7 +21,7 @@ namespace EvviZo
 
 		// LoadData: the fee and set lists as list grids (SetupSimpleGrid); each category button holds its
 		// category's number, which its MouseClick reads (as FormAccount's category buttons do).
-		private void xlb()
+		private void SetupLists()
 		{
 			this.SetupSimpleGrid(this.c1fg_contents);
 			this.SetupSimpleGrid(this.c1fg_specset);
@@ -39,7 +33,7 @@ namespace EvviZo
 		}
 
 		// LoadData: the spec sets.
-		private void xlh()
+		private void LoadSpecSets()
 		{
 			ShowSets(this.c1fg_specset);
 		}
@@ -66,7 +60,7 @@ namespace EvviZo
 
 		// LoadData: a stored spec's row (the lock and permission checks read it) and its diagnoses and onset
 		// dates in their boxes.
-		private void xll()
+		private void LoadSpec()
 		{
 			if (this._specId == -1)
 			{
@@ -84,7 +78,7 @@ namespace EvviZo
 		}
 
 		// LoadData: a stored spec's details, in their pairs of rows (SetupDetailGrid).
-		private void xlc()
+		private void LoadSpecDetails()
 		{
 			if (this._specId == -1)
 			{
@@ -96,14 +90,14 @@ namespace EvviZo
 		}
 
 		// btn_ryokin_disp_type_Click (LoadData, the fee display type chosen) and the display type's radios: the fees picked shown again.
-		private void Z()
+		private void RefreshRyokinList()
 		{
-			this.a(this._pickedRows);
+			this.ShowRyokinList(this._pickedRows);
 		}
 
 		// dbtn_consult_category_MouseClick, SelectRyokinBySort (a category, an item of its drop-down) and the search: the fees picked in the fee list, in their
 		// order (as FormAccount's fee list shows them).
-		private void a(DataRow[] rows)
+		private void ShowRyokinList(DataRow[] rows)
 		{
 			ShowRows(this.c1fg_contents, rows, this._ryokinTable);
 		}
@@ -121,7 +115,7 @@ namespace EvviZo
 		}
 
 		// btn_del_all_Click (btn_del_all, once confirmed): every detail gone.
-		private void hT()
+		private void ClearDetails()
 		{
 			this.c1fg_spec_detail.Rows.Count = this.c1fg_spec_detail.Rows.Fixed;
 		}
@@ -140,14 +134,14 @@ namespace EvviZo
 
 		// btn_sort_spec_detail_Click, c1fg_spec_detail_BeforeSort (the sort button, and the column sort cancelled): the details in the order of their group, each
 		// detail kept with its note row.
-		private void I()
+		private void SortDetailsByGroup()
 		{
 			SortDetailPairs(this.c1fg_spec_detail, "spec_gr_flg");
 		}
 
 		// DialogEkarteTreatAndPs.AddSpec (the treatment's item list adds a set; the set list's double-click too): the set's
 		// fees after the details, once the spec's lock is taken; false when the set holds none.
-		internal bool b(int set_id, string pet_id)
+		internal bool AddSet(int set_id, string pet_id)
 		{
 			if (!this.TryLockSpec())
 			{
@@ -171,15 +165,9 @@ namespace EvviZo
 			throw new NotSupportedException("UserCtrlEkarteAccount.SaveAccount");
 		}
 
-		// DialogEkarteTreatAndPs.btn_ok_Click (may the treatment be saved with the account): the spec's lock, as before any edit.
-		internal bool xld()
-		{
-			return this.CanEditSpec();
-		}
-
 		// DialogEkarteTreatAndPs.btn_ok_Click (the account's input before it is saved): an account with no detail is refused
 		// with the message of FormAccount's and the sales entry's registration (CheckDetailCount, ValidateHasItems).
-		internal bool sgi()
+		internal bool CheckDetailCount()
 		{
 			if (this.c1fg_spec_detail.Rows.Count > this.c1fg_spec_detail.Rows.Fixed)
 			{
@@ -192,7 +180,7 @@ namespace EvviZo
 		// DialogEkarteTreatAndPs.AddSpec (the treatment's item list adds a fee item with its count): the fee of the code
 		// after the details with the count as its quantity (visit_flg), once the spec's lock is taken; false when no fee
 		// has the code.
-		internal bool a(string code, string pet_id, int count)
+		internal bool AddRyokin(string code, string pet_id, int count)
 		{
 			DataRow[] fees = this._ryokinTable.Select("ryokin_code = " + code);
 			if (fees.Length == 0 || !this.TryLockSpec())

@@ -2051,7 +2051,7 @@ namespace EvviZo
             this._lineSeparator = Conversions.ToString('\r');
             // The layout is built before the fields are stored, so nothing run during layout can
             // see specId, karteNo, account or settings.
-            xkz();
+            InitializeComponent();
             this._specId = specId;
             this._karteNo = karteNo;
             this._account = account;
@@ -2073,17 +2073,17 @@ namespace EvviZo
         internal void LoadData()
         {
             this.LoadMasters();
-            this.xlj();
-            this.xlb();
-            this.xlh();
-            this.xll();
-            this.xlc();
+            this.ShowKarteAndPet();
+            this.SetupLists();
+            this.LoadSpecSets();
+            this.LoadSpec();
+            this.LoadSpecDetails();
             this.CreateContentsTooltip();
             this.CreateDetailTooltip();
             // At start every pickable fee item is listed, across all categories. A category click
             // narrows this set later.
             this._pickedRows = this._ryokinTable.Select("pick_flg = 1");
-            this.Z();
+            this.RefreshRyokinList();
             this._loaded = true;
         }
         private void LoadMasters()
@@ -2227,7 +2227,7 @@ namespace EvviZo
             DialogRyokinDispType dialog = new DialogRyokinDispType();
             if (dialog.ShowDialog(this) == DialogResult.OK)
             {
-                Z();
+                RefreshRyokinList();
             }
         }
         /// <summary>
@@ -2289,7 +2289,7 @@ namespace EvviZo
             else
             {
                 this._pickedRows = this._ryokinTable.Select("pick_flg = 1 and ryokin_category = " + Conversions.ToString(category));
-                this.a(this._pickedRows);
+                this.ShowRyokinList(this._pickedRows);
             }
         }
         /// <summary>
@@ -2401,7 +2401,7 @@ namespace EvviZo
                     {
                         this._pickedRows = this._ryokinTable.Select("pick_flg = 1 and sort_code > " + Conversions.ToString(lowerCode) + " and sort_code <= " + Conversions.ToString(upperCode));
                     }
-                    this.a(this._pickedRows);
+                    this.ShowRyokinList(this._pickedRows);
                 }
             }
         }
@@ -2774,7 +2774,7 @@ namespace EvviZo
                 return;
             if (MessageBox.Show("スペック詳細一時リストを全て取消しますか？", "詳細削除", (MessageBoxButtons.YesNo), (MessageBoxIcon.Asterisk), (MessageBoxDefaultButton.Button2)) !=
                DialogResult.Yes) return;
-            hT();
+            ClearDetails();
             var editSpecEventHandler = EditSpecEv;
             editSpecEventHandler?.Invoke(this._specId);
         }
@@ -3286,7 +3286,7 @@ namespace EvviZo
         }
         private void btn_sort_spec_detail_Click(object sender, EventArgs e)
         {
-            this.I();
+            this.SortDetailsByGroup();
         }
         /// <summary>
         /// Column-header sorting is always cancelled and replaced by the custom ordering in I, so
@@ -3295,7 +3295,7 @@ namespace EvviZo
         private void c1fg_spec_detail_BeforeSort(object sender, SortColEventArgs e)
         {
             e.Cancel = true;
-            this.I();
+            this.SortDetailsByGroup();
         }
         /// <summary>
         /// Callers use this before any edit. It takes the spec lock as a side effect.

@@ -193,12 +193,12 @@ namespace EvviZo.Tests.Jobs
 				C1FlexGrid details = DetailsOf(pane);
 				details.Cols.Count = 4;
 				details.Cols[3].Name = "visit_flg";
-				refusedEmpty = !pane.sgi();
-				added = pane.a("1301", "7", 3);
-				unknown = pane.a("9999", "7", 1);
+				refusedEmpty = !pane.CheckDetailCount();
+				added = pane.AddRyokin("1301", "7", 3);
+				unknown = pane.AddRyokin("9999", "7", 1);
 				name = details[details.Rows.Fixed, "ryokin_name"];
 				count = details[details.Rows.Fixed, "visit_flg"];
-				savable = pane.xld() && pane.sgi();
+				savable = pane.CanEditSpec() && pane.CheckDetailCount();
 			}, out seen);
 
 			Assert.IsType<EvaluateException>(Assert.Single(stops));
