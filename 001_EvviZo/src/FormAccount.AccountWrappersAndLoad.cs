@@ -121,9 +121,9 @@ namespace EvviZo
             set
             {
                 // The handler is detached from the old control before the new one is stored.
-                // Replacing the control therefore never leaves Kg attached twice or still attached
+                // Replacing the control therefore never leaves cbx_multi_unpaid_notpay_CheckedChanged attached twice or still attached
                 // to a discarded checkbox.
-                EventHandler obj = Kg;
+                EventHandler obj = cbx_multi_unpaid_notpay_CheckedChanged;
                 if (_cbx_multi_unpaid_notpay != null)
                 {
                     _cbx_multi_unpaid_notpay.CheckedChanged -= obj;
@@ -190,8 +190,8 @@ namespace EvviZo
             set
             {
                 // TextChanged moves with the label when it is reassigned. Assigning null simply
-                // detaches Kv.
-                EventHandler obj = Kv;
+                // detaches lbl_multi_payment_TextChanged.
+                EventHandler obj = lbl_multi_payment_TextChanged;
                 if (_lbl_multi_payment != null)
                 {
                     _lbl_multi_payment.TextChanged -= obj;
@@ -215,7 +215,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = Ka;
+                EventHandler obj = lbl_multi_open_paymentedit_Click;
                 if (_lbl_multi_open_paymentedit != null)
                 {
                     _lbl_multi_open_paymentedit.Click -= obj;
@@ -253,7 +253,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = K8;
+                EventHandler obj = lbl_multi_payment_title_TextChanged;
                 if (_lbl_multi_payment_title != null)
                 {
                     _lbl_multi_payment_title.TextChanged -= obj;
@@ -291,7 +291,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = q4;
+                EventHandler obj = btn_multi_next_prev_Click;
                 if (_btn_multi_next_prev != null)
                 {
                     _btn_multi_next_prev.Click -= obj;
@@ -343,7 +343,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = qu;
+                EventHandler obj = rbtn_pet_multi_CheckedChanged;
                 if (_rbtn_pet_multi != null)
                 {
                     _rbtn_pet_multi.CheckedChanged -= obj;
@@ -395,7 +395,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = G9;
+                EventHandler obj = lbl_open_depositedit_Click;
                 if (_lbl_open_depositedit != null)
                 {
                     _lbl_open_depositedit.Click -= obj;
@@ -419,7 +419,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = Gx;
+                EventHandler obj = lbl_close_depositedit_Click;
                 if (_lbl_close_depositedit != null)
                 {
                     _lbl_close_depositedit.Click -= obj;
@@ -443,7 +443,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = zu;
+                EventHandler obj = lbl_open_paymentedit_Click;
                 if (_lbl_open_paymentedit != null)
                 {
                     _lbl_open_paymentedit.Click -= obj;
@@ -467,7 +467,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = zm;
+                EventHandler obj = lbl_close_paymentedit_Click;
                 if (_lbl_close_paymentedit != null)
                 {
                     _lbl_close_paymentedit.Click -= obj;
@@ -659,9 +659,9 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // Each selection change on the combo box calls br. The handler is moved when the
+                // Each selection change on the combo box calls cbbx_specselect_edit_disp_SelectedIndexChanged. The handler is moved when the
                 // control is replaced.
-                EventHandler obj = br;
+                EventHandler obj = cbbx_specselect_edit_disp_SelectedIndexChanged;
                 if (_cbbx_specselect_edit_disp != null)
                 {
                     _cbbx_specselect_edit_disp.SelectedIndexChanged -= obj;
@@ -685,7 +685,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = c8;
+                EventHandler obj = btn_copy_spec_detail_Click;
                 if (_btn_copy_spec_detail != null)
                 {
                     _btn_copy_spec_detail.Click -= obj;
@@ -709,10 +709,10 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // This text box carries two handlers, Leave to KS and Enter to KM. Both are
+                // This text box carries two handlers, Leave to tbx_diagnosis1_anicom_ipet_disp_Leave and Enter to tbx_diagnosis1_anicom_ipet_disp_Enter. Both are
                 // detached together and reattached together, so they stay paired.
-                EventHandler obj = KS;
-                EventHandler obj2 = KM;
+                EventHandler obj = tbx_diagnosis1_anicom_ipet_disp_Leave;
+                EventHandler obj2 = tbx_diagnosis1_anicom_ipet_disp_Enter;
                 if (_tbx_diagnosis1_anicom_ipet_disp != null)
                 {
                     _tbx_diagnosis1_anicom_ipet_disp.Leave -= obj;
@@ -738,9 +738,9 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // This follows the same paired Leave and Enter pattern, with K2 and KE.
-                EventHandler obj = K2;
-                EventHandler obj2 = KE;
+                // This follows the same paired Leave and Enter pattern, with tbx_diagnosis2_anicom_ipet_disp_Leave and tbx_diagnosis2_anicom_ipet_disp_Enter.
+                EventHandler obj = tbx_diagnosis2_anicom_ipet_disp_Leave;
+                EventHandler obj2 = tbx_diagnosis2_anicom_ipet_disp_Enter;
                 if (_tbx_diagnosis2_anicom_ipet_disp != null)
                 {
                     _tbx_diagnosis2_anicom_ipet_disp.Leave -= obj;
@@ -794,7 +794,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = KX;
+                EventHandler obj = btn_print_specsheet_setting_only_Click;
                 if (_btn_print_specsheet_setting_only != null)
                 {
                     _btn_print_specsheet_setting_only.Click -= obj;
@@ -818,7 +818,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = KN;
+                EventHandler obj = btn_multi_print_specsheet_setting_only_Click;
                 if (_btn_multi_print_specsheet_setting_only != null)
                 {
                     _btn_multi_print_specsheet_setting_only.Click -= obj;
@@ -842,7 +842,7 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = KA;
+                EventHandler obj = btn_print_receipt_withdrawal_setting_only_Click;
                 if (_btn_print_receipt_withdrawal_setting_only != null)
                 {
                     _btn_print_receipt_withdrawal_setting_only.Click -= obj;
@@ -868,7 +868,7 @@ namespace EvviZo
             {
                 // This is a MouseEventHandler rather than an EventHandler. D therefore receives
                 // the click position as well.
-                MouseEventHandler obj = D;
+                MouseEventHandler obj = pbx_ins_payment_detail_MouseClick;
                 if (_pbx_ins_payment_detail != null)
                 {
                     _pbx_ins_payment_detail.MouseClick -= obj;
@@ -977,7 +977,7 @@ namespace EvviZo
             // fires until the form is shown.
             Activated += FormAccount_Activated;
             Load += FormAccount_Load;
-            Shown += z3;
+            Shown += FormAccount_Shown;
 
             // Pixel sizes scale with MDIParentStart.APPSIZE and are rounded to the nearest
             // integer. For example, 250 at a factor of 1.2 gives 300. The checked conversion

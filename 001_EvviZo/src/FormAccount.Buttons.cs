@@ -304,7 +304,7 @@ namespace EvviZo
 			I();
 		}
 
-		// 写した明細 (c8) を確かめて明細の終わりに足す
+		// 写した明細 (btn_copy_spec_detail_Click) を確かめて明細の終わりに足す
 		private void btn_paste_spec_Click(object sender, EventArgs e)
 		{
 			if (!kup)

@@ -73,7 +73,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.vo);
+				EventHandler value2 = new EventHandler(this.btn_do_last_diag_anicom_ipet_Click);
 				bool flag = this._btn_do_last_diag_anicom_ipet != null;
 				if (flag)
 				{
@@ -98,7 +98,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.xm);
+				EventHandler value2 = new EventHandler(this.btn_do_last_diag2_pf_Click);
 				bool flag = this._btn_do_last_diag2_pf != null;
 				if (flag)
 				{
@@ -123,7 +123,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.xu);
+				EventHandler value2 = new EventHandler(this.btn_do_last_diag1_pf_Click);
 				bool flag = this._btn_do_last_diag1_pf != null;
 				if (flag)
 				{
@@ -148,8 +148,8 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				PaintEventHandler value2 = new PaintEventHandler(this.t);
-				EventHandler value3 = new EventHandler(this.qf);
+				PaintEventHandler value2 = new PaintEventHandler(this.btn_attending_default_page1_Paint);
+				EventHandler value3 = new EventHandler(this.btn_attending_default_page1_Click);
 				bool flag = this._btn_attending_default_page1 != null;
 				if (flag)
 				{
@@ -176,8 +176,8 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.qC);
-				PaintEventHandler value3 = new PaintEventHandler(this.M);
+				EventHandler value2 = new EventHandler(this.btn_cashier_default_Click);
+				PaintEventHandler value3 = new PaintEventHandler(this.btn_cashier_default_Paint);
 				bool flag = this._btn_cashier_default != null;
 				if (flag)
 				{
@@ -456,7 +456,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kt);
+				EventHandler value2 = new EventHandler(this.cbx_multi_auto_print_CheckedChanged);
 				bool flag = this._cbx_multi_auto_print != null;
 				if (flag)
 				{
@@ -803,7 +803,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kz);
+				EventHandler value2 = new EventHandler(this.btn_multi_point_Click);
 				bool flag = this._btn_multi_point != null;
 				if (flag)
 				{
@@ -842,7 +842,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kd);
+				EventHandler value2 = new EventHandler(this.cbx_userflag2_CheckedChanged);
 				bool flag = this._cbx_multi_userflag2 != null;
 				if (flag)
 				{
@@ -867,7 +867,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.KK);
+				EventHandler value2 = new EventHandler(this.cbx_userflag1_CheckedChanged);
 				bool flag = this._cbx_multi_userflag1 != null;
 				if (flag)
 				{
@@ -906,9 +906,9 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				KeyPressEventHandler value2 = new KeyPressEventHandler(this.wp);
-				EventHandler value3 = new EventHandler(this.KH);
-				EventHandler value4 = new EventHandler(this.KG);
+				KeyPressEventHandler value2 = new KeyPressEventHandler(this.tbx_multi_account_date_KeyPress);
+				EventHandler value3 = new EventHandler(this.tbx_multi_account_date_Leave);
+				EventHandler value4 = new EventHandler(this.tbx_multi_account_date_Enter);
 				bool flag = this._tbx_multi_account_date != null;
 				if (flag)
 				{
@@ -951,7 +951,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kr);
+				EventHandler value2 = new EventHandler(this.btn_multi_paydate_Click);
 				bool flag = this._btn_multi_paydate != null;
 				if (flag)
 				{
@@ -990,7 +990,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Ky);
+				EventHandler value2 = new EventHandler(this.btn_multi_pay_Click);
 				bool flag = this._btn_multi_pay != null;
 				if (flag)
 				{
@@ -1029,7 +1029,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.K1);
+				EventHandler value2 = new EventHandler(this.btn_multi_print_specsheet_Click);
 				bool flag = this._btn_multi_print_specsheet != null;
 				if (flag)
 				{
@@ -1082,7 +1082,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kw);
+				EventHandler value2 = new EventHandler(this.lbl_multi_close_paymentedit_Click);
 				bool flag = this._lbl_multi_close_paymentedit != null;
 				if (flag)
 				{
@@ -1121,7 +1121,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.KW);
+				EventHandler value2 = new EventHandler(this.rbtn_multi_payment_creditcardall_CheckedChanged);
 				bool flag = this._rbtn_multi_payment_creditcardall != null;
 				if (flag)
 				{
@@ -1146,7 +1146,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Ke);
+				EventHandler value2 = new EventHandler(this.cbbx_multi_payment_creditcardcorp_SelectedIndexChanged);
 				bool flag = this._cbbx_multi_payment_creditcardcorp != null;
 				if (flag)
 				{
@@ -1171,7 +1171,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.K7);
+				EventHandler value2 = new EventHandler(this.rbtn_multi_payment_cashall_CheckedChanged);
 				bool flag = this._rbtn_multi_payment_cashall != null;
 				if (flag)
 				{
@@ -1196,7 +1196,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kh);
+				EventHandler value2 = new EventHandler(this.rbtn_multi_payment_none_CheckedChanged);
 				bool flag = this._rbtn_multi_payment_none != null;
 				if (flag)
 				{
@@ -1249,7 +1249,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.qm);
+				EventHandler value2 = new EventHandler(this.lbl_multi_open_depositedit_Click);
 				bool flag = this._lbl_multi_open_depositedit != null;
 				if (flag)
 				{
@@ -1316,7 +1316,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.qP);
+				EventHandler value2 = new EventHandler(this.lbl_multi_close_depositedit_Click);
 				bool flag = this._lbl_multi_close_depositedit != null;
 				if (flag)
 				{
@@ -1369,7 +1369,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.K9);
+				EventHandler value2 = new EventHandler(this.rbtn_multi_deposit_payoff_CheckedChanged);
 				bool flag = this._rbtn_multi_deposit_payoff != null;
 				if (flag)
 				{
@@ -1394,7 +1394,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kx);
+				EventHandler value2 = new EventHandler(this.rbtn_multi_deposit_usepart_CheckedChanged);
 				bool flag = this._rbtn_multi_deposit_usepart != null;
 				if (flag)
 				{
@@ -1419,7 +1419,7 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kc);
+				EventHandler value2 = new EventHandler(this.rbtn_multi_deposit_none_use_CheckedChanged);
 				bool flag = this._rbtn_multi_deposit_none_use != null;
 				if (flag)
 				{
@@ -1444,9 +1444,9 @@ namespace EvviZo
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Kb);
-				EventHandler value3 = new EventHandler(this.KF);
-				EventHandler value4 = new EventHandler(this.KQ);
+				EventHandler value2 = new EventHandler(this.tbx_multi_deposit_apply_Leave);
+				EventHandler value3 = new EventHandler(this.tbx_multi_deposit_apply_Enter);
+				EventHandler value4 = new EventHandler(this.tbx_multi_deposit_apply_TextChanged);
 				bool flag = this._tbx_multi_deposit_apply != null;
 				if (flag)
 				{

@@ -839,7 +839,7 @@ namespace EvviZo
 			this._cbbx_attending.Name = "cbbx_attending";
 			this._cbbx_attending.Size = new Size(140, 22);
 			this._cbbx_attending.TabIndex = 30;
-			this._cbbx_attending.SelectedIndexChanged += new System.EventHandler(this.q7);
+			this._cbbx_attending.SelectedIndexChanged += new System.EventHandler(this.cbbx_attending_SelectedIndexChanged);
 			this.Controls.Add(this._cbbx_attending);
 			//
 			// GroupBox4
@@ -2850,8 +2850,8 @@ namespace EvviZo
 			this._tbx_account_date.Name = "tbx_account_date";
 			this._tbx_account_date.Size = new Size(120, 22);
 			this._tbx_account_date.TabIndex = 234;
-			this._tbx_account_date.Enter += new System.EventHandler(this.qA);
-			this._tbx_account_date.Leave += new System.EventHandler(this.vL);
+			this._tbx_account_date.Enter += new System.EventHandler(this.tbx_account_date_Enter);
+			this._tbx_account_date.Leave += new System.EventHandler(this.tbx_account_date_Leave);
 			this._tbx_account_date.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.TextBox_KeyPress);
 			this.Controls.Add(this._tbx_account_date);
 			//
@@ -2931,8 +2931,8 @@ namespace EvviZo
 			this._tbx_payback_withdrawal_amount.Name = "tbx_payback_withdrawal_amount";
 			this._tbx_payback_withdrawal_amount.Size = new Size(120, 22);
 			this._tbx_payback_withdrawal_amount.TabIndex = 240;
-			this._tbx_payback_withdrawal_amount.Enter += new System.EventHandler(this.q0);
-			this._tbx_payback_withdrawal_amount.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.wU);
+			this._tbx_payback_withdrawal_amount.Enter += new System.EventHandler(this.tbx_payback_withdrawal_amount_Enter);
+			this._tbx_payback_withdrawal_amount.KeyPress += new System.Windows.Forms.KeyPressEventHandler(this.tbx_payback_withdrawal_amount_KeyPress);
 			this.Controls.Add(this._tbx_payback_withdrawal_amount);
 			//
 			// tbx_payback_withdrawal_date
@@ -2941,8 +2941,8 @@ namespace EvviZo
 			this._tbx_payback_withdrawal_date.Name = "tbx_payback_withdrawal_date";
 			this._tbx_payback_withdrawal_date.Size = new Size(120, 22);
 			this._tbx_payback_withdrawal_date.TabIndex = 241;
-			this._tbx_payback_withdrawal_date.Enter += new System.EventHandler(this.q3);
-			this._tbx_payback_withdrawal_date.Validated += new System.EventHandler(this.qj);
+			this._tbx_payback_withdrawal_date.Enter += new System.EventHandler(this.tbx_bill_limitdate_Enter);
+			this._tbx_payback_withdrawal_date.Validated += new System.EventHandler(this.tbx_bill_limitdate_Validated);
 			this.Controls.Add(this._tbx_payback_withdrawal_date);
 			//
 			// lbl_cap_deposit_withdrawal
@@ -3421,8 +3421,8 @@ namespace EvviZo
 			this._tbx_bill_limitdate.Name = "tbx_bill_limitdate";
 			this._tbx_bill_limitdate.Size = new Size(120, 22);
 			this._tbx_bill_limitdate.TabIndex = 290;
-			this._tbx_bill_limitdate.Enter += new System.EventHandler(this.q3);
-			this._tbx_bill_limitdate.Validated += new System.EventHandler(this.qj);
+			this._tbx_bill_limitdate.Enter += new System.EventHandler(this.tbx_bill_limitdate_Enter);
+			this._tbx_bill_limitdate.Validated += new System.EventHandler(this.tbx_bill_limitdate_Validated);
 			this.Controls.Add(this._tbx_bill_limitdate);
 			//
 			// tbx_bill_amount
@@ -3447,8 +3447,8 @@ namespace EvviZo
 			this._tbx_bill_date.Name = "tbx_bill_date";
 			this._tbx_bill_date.Size = new Size(120, 22);
 			this._tbx_bill_date.TabIndex = 293;
-			this._tbx_bill_date.Enter += new System.EventHandler(this.qU);
-			this._tbx_bill_date.Validated += new System.EventHandler(this.q5);
+			this._tbx_bill_date.Enter += new System.EventHandler(this.tbx_bill_date_Enter);
+			this._tbx_bill_date.Validated += new System.EventHandler(this.tbx_bill_date_Validated);
 			this.Controls.Add(this._tbx_bill_date);
 			//
 			// Label47
@@ -3584,8 +3584,8 @@ namespace EvviZo
 			this._tbx_receipt_date.Name = "tbx_receipt_date";
 			this._tbx_receipt_date.Size = new Size(120, 22);
 			this._tbx_receipt_date.TabIndex = 307;
-			this._tbx_receipt_date.Enter += new System.EventHandler(this.qU);
-			this._tbx_receipt_date.Validated += new System.EventHandler(this.q5);
+			this._tbx_receipt_date.Enter += new System.EventHandler(this.tbx_bill_date_Enter);
+			this._tbx_receipt_date.Validated += new System.EventHandler(this.tbx_bill_date_Validated);
 			this.Controls.Add(this._tbx_receipt_date);
 			//
 			// Label61
@@ -3732,7 +3732,7 @@ namespace EvviZo
 			this._cbx_userflag2.TabIndex = 322;
 			this._cbx_userflag2.Text = "ユーザーフラグ2";
 			this._cbx_userflag2.AutoSize = false;
-			this._cbx_userflag2.CheckedChanged += new System.EventHandler(this.Kd);
+			this._cbx_userflag2.CheckedChanged += new System.EventHandler(this.cbx_userflag2_CheckedChanged);
 			this.Controls.Add(this._cbx_userflag2);
 			//
 			// cbx_userflag1
@@ -3743,7 +3743,7 @@ namespace EvviZo
 			this._cbx_userflag1.TabIndex = 323;
 			this._cbx_userflag1.Text = "ユーザーフラグ1";
 			this._cbx_userflag1.AutoSize = false;
-			this._cbx_userflag1.CheckedChanged += new System.EventHandler(this.KK);
+			this._cbx_userflag1.CheckedChanged += new System.EventHandler(this.cbx_userflag1_CheckedChanged);
 			this.Controls.Add(this._cbx_userflag1);
 			//
 			// cbx_DEBUG_webapproval

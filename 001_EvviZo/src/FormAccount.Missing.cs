@@ -14,136 +14,136 @@ namespace EvviZo
 		// Open/CloseDepositEditLabel_Click; the payment panel's VisibleChanged reacts to it).
 
 		// PhotoButton (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
-		private void vo(object sender, EventArgs e)
+		private void btn_do_last_diag_anicom_ipet_Click(object sender, EventArgs e)
 		{
 			_tbx_diagnosis1_anicom_ipet.Text = kuf.diagnosis1;
 			_tbx_diagnosis2_anicom_ipet.Text = kuf.diagnosis2;
 		}
 
 		// CancelButton2 (_btn_do_last_diag2_pf Click): the second diagnosis and its onset date of the spec's insurance data.
-		private void xm(object sender, EventArgs e)
+		private void btn_do_last_diag2_pf_Click(object sender, EventArgs e)
 		{
 			_tbx_diagnosis2_pf.Text = kuf.diagnosis2;
 			_tbx_onsetdate2_pf.Text = kuf.onset_date2;
 		}
 
 		// DeleteButton2 (_btn_do_last_diag1_pf Click): the first diagnosis and its onset date of the spec's insurance data.
-		private void xu(object sender, EventArgs e)
+		private void btn_do_last_diag1_pf_Click(object sender, EventArgs e)
 		{
 			_tbx_diagnosis1_pf.Text = kuf.diagnosis1;
 			_tbx_onsetdate1_pf.Text = kuf.onset_date1;
 		}
 
 		// BottomButton (_btn_attending_default_page1 Click): the attending back to the list's first entry, the default.
-		private void qf(object sender, EventArgs e)
+		private void btn_attending_default_page1_Click(object sender, EventArgs e)
 		{
 			_cbbx_attending.SelectedIndex = _cbbx_attending.Items.Count > 0 ? 0 : -1;
 		}
 
 		// ExportButton (_btn_cashier_default Click): the cashier back to the list's first entry, the default.
-		private void qC(object sender, EventArgs e)
+		private void btn_cashier_default_Click(object sender, EventArgs e)
 		{
 			_cbbx_cashier.SelectedIndex = _cbbx_cashier.Items.Count > 0 ? 0 : -1;
 		}
 
 		// ActiveCheckBox2 (_cbx_multi_auto_print CheckedChanged): while the spec sheets print with the payment, their print button is not needed.
-		private void Kt(object sender, EventArgs e)
+		private void cbx_multi_auto_print_CheckedChanged(object sender, EventArgs e)
 		{
 			_btn_multi_print_specsheet.Enabled = !_cbx_multi_auto_print.Checked;
 		}
 
 		// ClearButton (_btn_multi_point Click)
-		private void Kz(object sender, EventArgs e)
+		private void btn_multi_point_Click(object sender, EventArgs e)
 		{
 			ShowPointDialog();
 		}
 
 		// BreedCheckBox (_cbx_multi_userflag2 CheckedChanged; cbx_userflag2 too)
-		private void Kd(object sender, EventArgs e)
+		private void cbx_userflag2_CheckedChanged(object sender, EventArgs e)
 		{
 			kwk = ((CheckBox)sender).Checked;
 		}
 
 		// NeuteredCheckBox2 (_cbx_multi_userflag1 CheckedChanged; cbx_userflag1 too)
-		private void KK(object sender, EventArgs e)
+		private void cbx_userflag1_CheckedChanged(object sender, EventArgs e)
 		{
 			kwj = ((CheckBox)sender).Checked;
 		}
 
 		// NewButton (_btn_multi_paydate Click): the calendar under the account date.
-		private void Kr(object sender, EventArgs e)
+		private void btn_multi_paydate_Click(object sender, EventArgs e)
 		{
 			SetTextBox_DateTime(_tbx_multi_account_date);
 		}
 
 		// EditButton (_btn_multi_pay Click)
-		private void Ky(object sender, EventArgs e)
+		private void btn_multi_pay_Click(object sender, EventArgs e)
 		{
 			Pay();
 		}
 
 		// CloseButton2 (_btn_multi_print_specsheet Click)
-		private void K1(object sender, EventArgs e)
+		private void btn_multi_print_specsheet_Click(object sender, EventArgs e)
 		{
 			ShowPrintSettingSpecSheet(false);
 		}
 
 		// SearchLabel (_lbl_multi_close_paymentedit Click)
-		private void Kw(object sender, EventArgs e)
+		private void lbl_multi_close_paymentedit_Click(object sender, EventArgs e)
 		{
 			_pnl_multi_payment_edit.Visible = false;
 		}
 
 		// ActionButton05 (_rbtn_multi_payment_creditcardall CheckedChanged): the amounts of the pets' accounts again.
-		private void KW(object sender, EventArgs e)
+		private void rbtn_multi_payment_creditcardall_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// ActionButton06 (_rbtn_multi_payment_cashall CheckedChanged): the amounts of the pets' accounts again.
-		private void K7(object sender, EventArgs e)
+		private void rbtn_multi_payment_cashall_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// ActionButton07 (_rbtn_multi_payment_none CheckedChanged): the amounts of the pets' accounts again.
-		private void Kh(object sender, EventArgs e)
+		private void rbtn_multi_payment_none_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// HelpLabel (_lbl_multi_open_depositedit Click)
-		private void qm(object sender, EventArgs e)
+		private void lbl_multi_open_depositedit_Click(object sender, EventArgs e)
 		{
 			_pnl_multi_deposit_edit.Visible = true;
 		}
 
 		// BackLabel (_lbl_multi_close_depositedit Click)
-		private void qP(object sender, EventArgs e)
+		private void lbl_multi_close_depositedit_Click(object sender, EventArgs e)
 		{
 			_pnl_multi_deposit_edit.Visible = false;
 		}
 
 		// ActionButton08 (_rbtn_multi_deposit_payoff CheckedChanged): the amounts of the pets' accounts again.
-		private void K9(object sender, EventArgs e)
+		private void rbtn_multi_deposit_payoff_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// NoRadioButton (_rbtn_multi_deposit_usepart CheckedChanged): the amounts of the pets' accounts again.
-		private void Kx(object sender, EventArgs e)
+		private void rbtn_multi_deposit_usepart_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// FormPanel08 (_rbtn_multi_deposit_none_use CheckedChanged): the amounts of the pets' accounts again.
-		private void Kc(object sender, EventArgs e)
+		private void rbtn_multi_deposit_none_use_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// InputTextBox (_tbx_multi_deposit_apply Leave): the deposit used, as a number.
-		private void Kb(object sender, EventArgs e)
+		private void tbx_multi_deposit_apply_Leave(object sender, EventArgs e)
 		{
 			TextBox box = (TextBox)sender;
 			ksw = kyd(box.Text);
@@ -151,38 +151,38 @@ namespace EvviZo
 		}
 
 		// InputTextBox (_tbx_multi_deposit_apply Enter)
-		private void KF(object sender, EventArgs e)
+		private void tbx_multi_deposit_apply_Enter(object sender, EventArgs e)
 		{
 			TextBox_SelectAll(sender, e);
 		}
 
 		// InputTextBox (_tbx_multi_deposit_apply TextChanged): the deposit used, as the single account's box takes it.
-		private void KQ(object sender, EventArgs e)
+		private void tbx_multi_deposit_apply_TextChanged(object sender, EventArgs e)
 		{
 			UsePointTextBox_TextChanged(sender, e);
 		}
 
 		// AccountCheckBox1 (_cbx_multi_unpaid_notpay CheckedChanged)
-		private void Kg(object sender, EventArgs e)
+		private void cbx_multi_unpaid_notpay_CheckedChanged(object sender, EventArgs e)
 		{
 			OnRefreshEvent(sender, e);
 		}
 
 		// AccountLabel10 (_lbl_multi_open_paymentedit Click)
-		private void Ka(object sender, EventArgs e)
+		private void lbl_multi_open_paymentedit_Click(object sender, EventArgs e)
 		{
 			_pnl_multi_payment_edit.Visible = true;
 		}
 
 		// AccountButton1 (_btn_multi_next_prev Click): between the pets' spec sheets and their insurance.
-		private void q4(object sender, EventArgs e)
+		private void btn_multi_next_prev_Click(object sender, EventArgs e)
 		{
 			_pnl_multi_spec_sheet.Visible = !_pnl_multi_spec_sheet.Visible;
 			_pnl_multi_ins.Visible = !_pnl_multi_spec_sheet.Visible;
 		}
 
 		// AccountRadioButton1 (_rbtn_pet_multi CheckedChanged): the accounts of all the pets together.
-		private void qu(object sender, EventArgs e)
+		private void rbtn_pet_multi_CheckedChanged(object sender, EventArgs e)
 		{
 			kul = _rbtn_pet_multi.Checked;
 			_pnl_multi.Visible = kul;
@@ -190,32 +190,32 @@ namespace EvviZo
 		}
 
 		// AccountLabel16 (_lbl_open_depositedit Click)
-		private void G9(object sender, EventArgs e)
+		private void lbl_open_depositedit_Click(object sender, EventArgs e)
 		{
 			_pnl_deposit_edit.Visible = true;
 		}
 
 		// AccountLabel17 (_lbl_close_depositedit Click)
-		private void Gx(object sender, EventArgs e)
+		private void lbl_close_depositedit_Click(object sender, EventArgs e)
 		{
 			_pnl_deposit_edit.Visible = false;
 		}
 
 		// AccountLabel18 (_lbl_open_paymentedit Click)
-		private void zu(object sender, EventArgs e)
+		private void lbl_open_paymentedit_Click(object sender, EventArgs e)
 		{
 			_pnl_payment_edit.Visible = true;
 		}
 
 		// AccountLabel19 (_lbl_close_paymentedit Click)
-		private void zm(object sender, EventArgs e)
+		private void lbl_close_paymentedit_Click(object sender, EventArgs e)
 		{
 			_pnl_payment_edit.Visible = false;
 		}
 
 		// AccountComboBox1 (_cbbx_specselect_edit_disp SelectedIndexChanged): the sheet left keeps its insurance data (kuf), and
 		// the chosen sheet's is on the screen.
-		private void br(object sender, EventArgs e)
+		private void cbbx_specselect_edit_disp_SelectedIndexChanged(object sender, EventArgs e)
 		{
 			int index = _cbbx_specselect_edit_disp.SelectedIndex;
 			if (index < 0 || index >= kui.Count)
@@ -234,7 +234,7 @@ namespace EvviZo
 		}
 
 		// AccountButton2 (_btn_copy_spec_detail Click): the spec's details are kept for pasting (btn_paste_spec).
-		private void c8(object sender, EventArgs e)
+		private void btn_copy_spec_detail_Click(object sender, EventArgs e)
 		{
 			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_spec_detail;
 			spec_detail_copy_itemlist.Clear();
@@ -252,7 +252,7 @@ namespace EvviZo
 		}
 
 		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Leave): a changed diagnosis goes into the insurance data.
-		private void KS(object sender, EventArgs e)
+		private void tbx_diagnosis1_anicom_ipet_disp_Leave(object sender, EventArgs e)
 		{
 			if (_tbx_diagnosis1_anicom_ipet_disp.Text == kwc)
 			{
@@ -263,13 +263,13 @@ namespace EvviZo
 		}
 
 		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Enter): the text before the edit.
-		private void KM(object sender, EventArgs e)
+		private void tbx_diagnosis1_anicom_ipet_disp_Enter(object sender, EventArgs e)
 		{
 			kwc = _tbx_diagnosis1_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Leave)
-		private void K2(object sender, EventArgs e)
+		private void tbx_diagnosis2_anicom_ipet_disp_Leave(object sender, EventArgs e)
 		{
 			if (_tbx_diagnosis2_anicom_ipet_disp.Text == kwc)
 			{
@@ -280,56 +280,56 @@ namespace EvviZo
 		}
 
 		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Enter)
-		private void KE(object sender, EventArgs e)
+		private void tbx_diagnosis2_anicom_ipet_disp_Enter(object sender, EventArgs e)
 		{
 			kwc = _tbx_diagnosis2_anicom_ipet_disp.Text;
 		}
 
 		// AccountButton3 (_btn_print_specsheet_setting_only Click)
-		private void KX(object sender, EventArgs e)
+		private void btn_print_specsheet_setting_only_Click(object sender, EventArgs e)
 		{
 			ShowPrintSettingSpecSheet(true);
 		}
 
 		// AccountButton4 (_btn_multi_print_specsheet_setting_only Click)
-		private void KN(object sender, EventArgs e)
+		private void btn_multi_print_specsheet_setting_only_Click(object sender, EventArgs e)
 		{
 			ShowPrintSettingSpecSheet(true);
 		}
 
 		// AccountButton5 (_btn_print_receipt_withdrawal_setting_only Click): the print settings of the deposit receipt, without printing.
-		private void KA(object sender, EventArgs e)
+		private void btn_print_receipt_withdrawal_setting_only_Click(object sender, EventArgs e)
 		{
 			frm_printsetting_receipt = new FormPrintSettingReceipt(FormPrintSettingReceipt.ReceiptType.DepositWithdrawal, true);
 			frm_printsetting_receipt.ShowDialog(this);
 		}
 
 		// FormAccount (Shown): the focus waits on the dummy button, so no box starts in its edit.
-		private void z3(object sender, EventArgs e)
+		private void FormAccount_Shown(object sender, EventArgs e)
 		{
 			_btn_dummy.Focus();
 		}
 
 		// NameTextBox (_tbx_multi_account_date KeyPress)
-		private void wp(object sender, KeyPressEventArgs e)
+		private void tbx_multi_account_date_KeyPress(object sender, KeyPressEventArgs e)
 		{
 			TextBox_KeyPress(sender, e);
 		}
 
 		// InitToolTip (discount tooltip Popup)
-		private void kym(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		private void ToolTip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.kym");
+			throw new NotSupportedException("FormAccount.ToolTip_Popup");
 		}
 
 		// InitNoteToolTip (insurance payment tooltip Popup)
-		private void kyn(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		private void NoteToolTip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new NotSupportedException("FormAccount.kyn");
+			throw new NotSupportedException("FormAccount.NoteToolTip_Popup");
 		}
 
 		// Ф.υ (spec sheet print setting FormClosed)
-		private void c(object sender, FormClosedEventArgs e)
+		private void frm_printsetting_specsheet_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			frm_printsetting_specsheet.Dispose();
 		}
@@ -352,7 +352,7 @@ namespace EvviZo
 		}
 
 		// ShowCalendarForSecondDate (second onset date calendar FormClosed)
-		private void F(object sender, FormClosedEventArgs e)
+		private void SecondDateCalendar_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			FormCalendar calendar = (FormCalendar)sender;
 			if (calendar.is_select)
@@ -537,7 +537,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.woj");
 		}
 
-		// Ke (_cbbx_multi_payment_creditcardcorp SelectedIndexChanged): like the options of its payment group,
+		// cbbx_multi_payment_creditcardcorp_SelectedIndexChanged: like the options of its payment group,
 		// the amounts of the pets' accounts again.
 		private void wms()
 		{
@@ -574,7 +574,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.h");
 		}
 
-		// q7 (attending of the insurance spec)
+		// cbbx_attending_SelectedIndexChanged (attending of the insurance spec)
 		private string q()
 		{
 			return _cbbx_attending.Text;
@@ -740,7 +740,7 @@ namespace EvviZo
 		}
 
 		// Controls the pieces name by their short names: the remains (ChangeAmount_TextChanged, coloured while something remains),
-		// the payment label and its copy in the payment edit panel (K8, Kv), the amount of the deposit
+		// the payment label and its copy in the payment edit panel (lbl_multi_payment_title_TextChanged, lbl_multi_payment_TextChanged), the amount of the deposit
 		// entry (wno). The balances cb and wop show (uyk, x1) have no control of their own: reading one throws.
 		private Control uyd { get { return _lbl_remain_result; } }
 		private Control uyk { get { throw new NotSupportedException("FormAccount.uyk"); } }

@@ -8,7 +8,7 @@ namespace EvviZo
 {
     public partial class FormAccount
     {
-        private void vL(object sender, System.EventArgs e)
+        private void tbx_account_date_Leave(object sender, System.EventArgs e)
         {
             var txb_ = (TextBox)sender;
             if (kum == 2)
@@ -40,7 +40,7 @@ namespace EvviZo
             }
         }
 
-        private void q7(object sender, System.EventArgs e)
+        private void cbbx_attending_SelectedIndexChanged(object sender, System.EventArgs e)
         {
             kuf.attending = q();
         }
@@ -249,7 +249,7 @@ namespace EvviZo
             FormAccount.Ф.bbyl(this, is_copies);
         }
 
-        private void qA(object sender, System.EventArgs e)
+        private void tbx_account_date_Enter(object sender, System.EventArgs e)
         {
             var textbox_ = (TextBox)sender;
             kwc = textbox_.Text;
@@ -257,7 +257,7 @@ namespace EvviZo
         private void kyf(object sender, System.Windows.Forms.MouseEventArgs e)
         {
         }
-        private void qj(object sender, System.EventArgs e)
+        private void tbx_bill_limitdate_Validated(object sender, System.EventArgs e)
         {
             var textBox2_ = (TextBox)sender;
             var strErrMsg_ = "";
@@ -279,7 +279,7 @@ namespace EvviZo
                 textBox2_.Focus();
             }
         }
-        private void q0(object sender, System.EventArgs e)
+        private void tbx_payback_withdrawal_amount_Enter(object sender, System.EventArgs e)
         {
             ((TextBox)sender).SelectAll();
         }
@@ -288,7 +288,7 @@ namespace EvviZo
             ((TextBox)sender).SelectAll();
         }
 
-        private void q3(object sender, System.EventArgs e)
+        private void tbx_bill_limitdate_Enter(object sender, System.EventArgs e)
         {
             var tmxb = (TextBox)sender;
             kwc = tmxb.Text;
@@ -301,7 +301,7 @@ namespace EvviZo
             var textbox_ = (TextBox)sender;
             textbox_.SelectAll();
         }
-        private void wU(object sender, System.Windows.Forms.KeyPressEventArgs e)
+        private void tbx_payback_withdrawal_amount_KeyPress(object sender, System.Windows.Forms.KeyPressEventArgs e)
         {
             var textbox_ = (TextBox)sender;
 
@@ -371,7 +371,7 @@ namespace EvviZo
             FormAccount.Ф.υ(this, is_copies, is_feeburden);
         }
 
-        private void qU(object sender, System.EventArgs e)
+        private void tbx_bill_date_Enter(object sender, System.EventArgs e)
         {
             var textbox_ = (TextBox)sender;
             kwc = textbox_.Text;
@@ -381,7 +381,7 @@ namespace EvviZo
             ((TextBox)sender).SelectAll();
         }
 
-        private void q5(object sender, System.EventArgs e)
+        private void tbx_bill_date_Validated(object sender, System.EventArgs e)
         {
             var textBox5_ = (TextBox)sender;
             var strErrMsg_ = "";
@@ -736,7 +736,7 @@ namespace EvviZo
             }
         }
 
-        private void t(object sender, System.Windows.Forms.PaintEventArgs e)
+        private void btn_attending_default_page1_Paint(object sender, System.Windows.Forms.PaintEventArgs e)
         {
 
             var btn = (System.Windows.Forms.Button)sender;
@@ -764,7 +764,7 @@ namespace EvviZo
                 }
             }
         }
-        private void M(object sender, System.Windows.Forms.PaintEventArgs e)
+        private void btn_cashier_default_Paint(object sender, System.Windows.Forms.PaintEventArgs e)
         {
 
             var btn = (System.Windows.Forms.Button)sender;

@@ -463,7 +463,7 @@ namespace EvviZo
             kxo.AutomaticDelay = 500;
             kxo.AutoPopDelay = 7000;
             kxo.Font = new Font((string)kk.xmq(), 8f, FontStyle.Regular);
-            kxo.Popup += kym;
+            kxo.Popup += ToolTip_Popup;
         }
 
         private void HideToolTip(object sender, RowColEventArgs args)
@@ -477,7 +477,7 @@ namespace EvviZo
             kxp.AutomaticDelay = 500;
             kxp.AutoPopDelay = 7000;
             kxp.Font = new Font((string)kk.xmq(), 8f, FontStyle.Regular);
-            kxp.Popup += kyn;
+            kxp.Popup += NoteToolTip_Popup;
         }
 
         private void ShowNoteToolTip(object sender, RowColEventArgs args)
@@ -681,7 +681,7 @@ namespace EvviZo
                 kxx = new Timer();
                 kxx.Interval = 30;
                 kxx.Tag = 0;
-                kxx.Tick += kyo;
+                kxx.Tick += TickTimer_Tick;
             }
             kxx.Start();
         }

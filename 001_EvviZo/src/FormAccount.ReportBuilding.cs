@@ -548,7 +548,7 @@ namespace EvviZo
         /// guideline method, with an inpatient count of 0 or 1, and only when msg3 passes wos.
         /// Otherwise it stays 0.
         /// </summary>
-        private void D(object sender, MouseEventArgs e)
+        private void pbx_ins_payment_detail_MouseClick(object sender, MouseEventArgs e)
         {
 
             try
@@ -872,7 +872,7 @@ namespace EvviZo
         /// Timer handler that needs two ticks. The first tick only sets Tag to 1. The second stops
         /// the timer, resets Tag to 0 and sends the key once.
         /// </summary>
-        private static void kyo(object obj, EventArgs ev)
+        private static void TickTimer_Tick(object obj, EventArgs ev)
         {
             var t = (System.Windows.Forms.Timer)obj;
             if (Conversions.ToInteger(t.Tag) == 1)
@@ -934,12 +934,12 @@ namespace EvviZo
             }
 
             /// <summary>
-            /// Same pattern for the print settings form, using handler c.
+            /// Same pattern for the print settings form, using handler frm_printsetting_specsheet_FormClosed.
             /// </summary>
             internal static void υ(object form, FormPrintSettingSpecSheet value)
             {
                 FormAccount owner = (FormAccount)form;
-                FormClosedEventHandler handler = new FormClosedEventHandler(owner.c);
+                FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_printsetting_specsheet_FormClosed);
                 if (owner.ksi != null)
                 {
                     owner.ksi.FormClosed -= handler;

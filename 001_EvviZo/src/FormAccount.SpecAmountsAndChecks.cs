@@ -539,7 +539,7 @@ namespace EvviZo
 				initialDate = Conversions.ToDate(dateBox.Text);
 			}
 			var calendar = new FormCalendar(location, ref resultBox, initialDate);
-			calendar.FormClosed += new System.Windows.Forms.FormClosedEventHandler(F);
+			calendar.FormClosed += new System.Windows.Forms.FormClosedEventHandler(SecondDateCalendar_FormClosed);
 			calendar.Show(this);
 		}
 		private void DateTextBox_Enter(object sender, System.EventArgs e)

@@ -468,26 +468,26 @@ namespace EvviZo
 		/// <summary>
 		/// ????????????
 		/// </summary>
-		private void Ke(object sender, EventArgs e)
+		private void cbbx_multi_payment_creditcardcorp_SelectedIndexChanged(object sender, EventArgs e)
 		{
 			wms();
 		}
 
 
-		private void K8(object sender, EventArgs e)
+		private void lbl_multi_payment_title_TextChanged(object sender, EventArgs e)
 		{
 
 			xY.Text = xp.Text;
 		}
 
 
-		private void Kv(object sender, EventArgs e)
+		private void lbl_multi_payment_TextChanged(object sender, EventArgs e)
 		{
 
 			xI.Text = xU.Text;
 		}
 
-		private void KG(object sender, EventArgs e)
+		private void tbx_multi_account_date_Enter(object sender, EventArgs e)
 		{
 			kxg = ((TextBox) sender).Text;
 		}
@@ -498,7 +498,7 @@ namespace EvviZo
 		/// </summary>
 		/// <param name="sender"></param>
 		/// <param name="e"></param>
-		private void KH(object sender, EventArgs e)
+		private void tbx_multi_account_date_Leave(object sender, EventArgs e)
 		{
 			TextBox tmp = (TextBox) sender;
 			//????????
