@@ -93,7 +93,7 @@ using System.Drawing.Imaging;
 					// Only this branch uses <= so the top code of the last section is included.
 					kuw = ksl.Select("科目区分>" + kind + " And 科目区分<=" + kind2);
 				}
-				a(kuw);
+				ShowRyokinList(kuw);
 			}
 		}
 
@@ -217,7 +217,7 @@ using System.Drawing.Imaging;
 			DialogRyokinDispType frm = new DialogRyokinDispType();
 			if (frm.ShowDialog(this) == System.Windows.Forms.DialogResult.OK)
 			{
-				wox();
+				RefreshRyokinList();
 			}
 		}
 		/// <summary>	
@@ -335,7 +335,7 @@ using System.Drawing.Imaging;
 		}
 		private void FormAccount_Activated(object eventSender, System.EventArgs eventArgs)
 		{
-			I();
+			SortDetails();
 		}
 		private void FlexGrid_KeyPressEdit(object eventSender, KeyPressEditEventArgs eventArgs)
 		{
@@ -523,7 +523,7 @@ using System.Drawing.Imaging;
 			{
 				string strText = Conversions.ToString(ctl[eventArgs.Row, eventArgs.Col]);
                 // 勘定科目の場合
-				if (!wos(strText)) // 数値
+				if (!IsNumeric(strText)) // 数値
 				{
                     MessageBox.Show(strText + "は半角数字ではありません。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					ctl[eventArgs.Row, eventArgs.Col] = kva;
@@ -562,11 +562,11 @@ using System.Drawing.Imaging;
 						result = false;
 					}
 				}
-				else if (wos(strText))
+				else if (IsNumeric(strText))
 				{
 					// 数値？
 					double acRate = Math.Abs(Conversions.ToInteger(strText));
-					double totalValue = Math.Abs(kyd(Conversions.ToString(ctl[eventArgs.Row, ctl.Cols.IndexOf("AcItem")])));
+					double totalValue = Math.Abs(ToInteger(Conversions.ToString(ctl[eventArgs.Row, ctl.Cols.IndexOf("AcItem")])));
 					if (acRate > totalValue)
 					{
 						acRate = totalValue;
@@ -583,12 +583,12 @@ using System.Drawing.Imaging;
 			else if (i == ctl.Cols.IndexOf("AcItemName"))
 			{
 				string strText = Conversions.ToString(ctl[eventArgs.Row, eventArgs.Col]);
-				// A null cell is turned into "" before wos checks it.
+				// A null cell is turned into "" before IsNumeric checks it.
 				if (strText == null)
 				{
 					strText = "";
 				}
-				if (!wos(strText)) // 数値
+				if (!IsNumeric(strText)) // 数値
 				{
                     MessageBox.Show(strText + "は半角数字ではありません。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					ctl[eventArgs.Row, eventArgs.Col] = kva;
@@ -600,7 +600,7 @@ using System.Drawing.Imaging;
 		private void FlexGrid_ValidatedEdit(System.Object eventSender, RowColEventArgs eventArgs)
 		{
 			C1FlexGrid ctl = (C1FlexGrid) eventSender;
-			int intRowTag = kyd(Conversions.ToString(ctl[eventArgs.Row, ctl.Cols.IndexOf("AcItem")]));
+			int intRowTag = ToInteger(Conversions.ToString(ctl[eventArgs.Row, ctl.Cols.IndexOf("AcItem")]));
 			string strAcUnit = Conversions.ToString(ctl[eventArgs.Row, ctl.Cols.IndexOf("Rate")]);
 			string strValue = Conversions.ToString(ctl[eventArgs.Row, ctl.Cols.IndexOf("AcItemName")]);
 			// The checks below run only when the AcItem value is negative. Answering No puts back
@@ -651,7 +651,7 @@ using System.Drawing.Imaging;
 		{
 			// Sorting by clicking a column is always cancelled. I() is called instead.
 			eventArgs.Cancel = true;
-			I();
+			SortDetails();
 		}
 		private void FlexGrid_AfterSort(System.Object eventSender, SortColEventArgs eventArgs)
 		{

@@ -1051,7 +1051,7 @@ namespace EvviZo
             kuh = "";
             kui = new List<FormAccount.AccountDataSet>();
             // kuj and kum start at 1. kum equal to 1 is the value that makes ReturnToSpecList run
-            // its wov() check.
+            // its ConfirmLeave() check.
             kuj = 1;
             kuk = new Hashtable();
             kul = false;
@@ -1156,9 +1156,9 @@ namespace EvviZo
             kyb = string.Concat(Application.StartupPath, (string)global::g.kk.alqz());
             kyc = null;
 
-            // wlq() runs after every field above has been given its starting value.
-            wlq();
-            // ksd is assigned only after wlq() returns. Anything wlq() reads from ksd still has
+            // InitializeComponent() runs after every field above has been given its starting value.
+            InitializeComponent();
+            // ksd is assigned only after InitializeComponent() returns. Anything InitializeComponent() reads from ksd still has
             // the default Color.
             ksd = Color.FromArgb(238, 255, 238);
         }
@@ -1230,12 +1230,12 @@ namespace EvviZo
 
         private void ReturnToSpecList(object sender, EventArgs e)
         {
-            // When kum is 1, leaving for the record list depends on wov(). If it returns true,
+            // When kum is 1, leaving for the record list depends on ConfirmLeave(). If it returns true,
             // wE() runs first. If it returns false, the method returns and the mode and hiding
             // event are left unchanged.
             if (kum == 1)
             {
-                if (wov())
+                if (ConfirmLeave())
                 {
                     wE();
                 }
@@ -1272,9 +1272,9 @@ namespace EvviZo
 
         private void RaiseFormHiding(object sender, EventArgs e)
         {
-            // wnz() runs before any subscriber is notified. It also runs when no subscriber
+            // ClosePopups() runs before any subscriber is notified. It also runs when no subscriber
             // exists.
-            wnz();
+            ClosePopups();
             // The delegate is copied to a local variable before the null check. A handler removed
             // between the check and the call then cannot cause a NullReferenceException.
             FormAccount.FormHidingEventHandler handler = kuv;
@@ -1364,7 +1364,7 @@ namespace EvviZo
                 // to screen coordinates. The drop-down therefore opens just under the button's
                 // bottom edge, aligned with its left side.
                 Point location = button.PointToScreen(new Point(-1, checked(button.Height - 2)));
-                List<string[]> items = this.a(categoryId);
+                List<string[]> items = this.SetCategory(categoryId);
                 List<string> ids = new List<string>();
                 List<string> names = new List<string>();
                 // Each entry must have at least two elements. Element 0 becomes the id and element
@@ -1387,7 +1387,7 @@ namespace EvviZo
                 // expression. For example, category 3 produces the prefix followed by "3". The
                 // resulting rows replace kuw before they are passed on.
                 kuw = ksl.Select(string.Concat((string)global::g.kk.zef(), Conversions.ToString(categoryId)));
-                this.a(kuw);
+                this.ShowRyokinList(kuw);
             }
         }
 

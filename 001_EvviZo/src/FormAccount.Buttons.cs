@@ -67,8 +67,8 @@ namespace EvviZo
 			}
 			kuf.pt_service = dialog.pt_service;
 			kuf.pt_use = dialog.ret_use;
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// 保険の設定: 明細書の保険会社の画面を開く (登録すると SetSpecInsurance で戻る)
@@ -81,7 +81,7 @@ namespace EvviZo
 					new DialogInsAnicom(kuf, kub, date, date, false).ShowDialog(this);
 					break;
 				case global::w.ac.InsuranceType.IPet:
-					new DialogInsIPet(kuf, kyd(kuf.ins_no), date, date, kuf.is_use).ShowDialog(this);
+					new DialogInsIPet(kuf, ToInteger(kuf.ins_no), date, date, kuf.is_use).ShowDialog(this);
 					break;
 			}
 		}
@@ -266,9 +266,9 @@ namespace EvviZo
 			{
 				kuf.discount = 0m;
 			}
-			else if (wos(text))
+			else if (IsNumeric(text))
 			{
-				int discount = Math.Abs(kyd(text));
+				int discount = Math.Abs(ToInteger(text));
 				kuf.discount = kuf.discount_type == (string)global::g.kk.yzd() ? Math.Min(discount, 100) : discount;
 			}
 			else
@@ -301,7 +301,7 @@ namespace EvviZo
 		// 明細の並べ替え
 		private void btn_sort_spec_detail_Click(object sender, EventArgs e)
 		{
-			I();
+			SortDetails();
 		}
 
 		// 写した明細 (btn_copy_spec_detail_Click) を確かめて明細の終わりに足す
@@ -320,14 +320,14 @@ namespace EvviZo
 			{
 				_c1fg_spec_detail.AddItem(cells, _c1fg_spec_detail.Rows.Count, 0);
 			}
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// 前回の会計 (woi) を確かめて明細に足す; 前回が無ければ何もしない
 		private void btn_do_lastspec_Click(object sender, EventArgs e)
 		{
-			DataTable last = woi(kuc.w);
+			DataTable last = GetLastSpec(kuc.w);
 			if (last.Rows.Count == 0)
 			{
 				return;
@@ -337,8 +337,8 @@ namespace EvviZo
 				return;
 			}
 			_c1fg_spec_detail.AddItem(last.Rows[0].ItemArray, _c1fg_spec_detail.Rows.Count, 0);
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// 選んだ明細を消す
@@ -349,8 +349,8 @@ namespace EvviZo
 				return;
 			}
 			_c1fg_spec_detail.RemoveItem(_c1fg_spec_detail.Row);
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// 明細を全て消す (UserCtrlEkarteAccount の同じボタンと同じ確認)
@@ -361,8 +361,8 @@ namespace EvviZo
 				return;
 			}
 			_c1fg_spec_detail.Rows.Count = _c1fg_spec_detail.Rows.Fixed;
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// 明細書の追加: このペットの次のシート (LoadAccountList が最初のシートを作るのと同じ)
@@ -395,8 +395,8 @@ namespace EvviZo
 		private void cbx_ins_CheckedChanged(object sender, EventArgs e)
 		{
 			kuf.is_use = _cbx_ins.Checked;
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// 未収を損金にするのは確認 (ライセンスのあるときだけ OK) のうえ

@@ -101,14 +101,14 @@ namespace EvviZo
 				string text2 = (string)global::g.kk.zcz() + c1FlexGrid.Cols[e.Col].Name;
 				string text3 = (string)global::g.kk.zda() + System.Convert.ToString(c1FlexGrid[e.Row, e.Col]);
 				string text4 = text + (string)global::g.kk.ypo() + text2 + (string)global::g.kk.ypo() + text3 + (string)global::g.kk.ypq() + ex2.Message + (string)global::g.kk.ypq() + ex2.StackTrace + (string)global::g.kk.ypq();
-				S(text4);
+				AppendLog(text4);
 				ProjectData.ClearProjectError();
 			}
 			// cQ runs when the last row of this column is drawn, outside the try, so it runs
 			// whether or not an error happened while drawing.
 			if (e.Row == checked(c1FlexGrid.Rows.Count - 1) && Operators.CompareString(c1FlexGrid.Cols[e.Col].Name, (string)global::g.kk.zcl(), false) == 0)
 			{
-				cQ();
+				FlushLog();
 			}
 		}
 
@@ -146,8 +146,8 @@ namespace EvviZo
 			}
 			else
 			{
-				wnp();
-				wnq();
+				UpdateBillAmount();
+				ShowPaymentAmounts();
 			}
 		}
 
@@ -599,9 +599,9 @@ namespace EvviZo
 				{
 					ProjectData.SetProjectError(ex);
 					flag = false;
-					// On an error the result comes from e(visitorId) when kum is 1, and from wol()
+					// On an error the result comes from e(visitorId) when kum is 1, and from CheckSpecTimeStamps()
 					// otherwise.
-					flag = ((kum != 1) ? wol() : CheckSpecTimeStamp(visitorId));
+					flag = ((kum != 1) ? CheckSpecTimeStamps() : CheckSpecTimeStamp(visitorId));
 					ProjectData.ClearProjectError();
 				}
 			}

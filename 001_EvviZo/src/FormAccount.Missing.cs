@@ -146,7 +146,7 @@ namespace EvviZo
 		private void tbx_multi_deposit_apply_Leave(object sender, EventArgs e)
 		{
 			TextBox box = (TextBox)sender;
-			ksw = kyd(box.Text);
+			ksw = ToInteger(box.Text);
 			box.Text = ksw.ToString((string)global::g.kk.yie());
 		}
 
@@ -230,7 +230,7 @@ namespace EvviZo
 			}
 			kuj = index + 1;
 			kuf = kui[index].ds_spec_ins;
-			v();
+			ShowSpecInsurance();
 		}
 
 		// AccountButton2 (_btn_copy_spec_detail Click): the spec's details are kept for pasting (btn_paste_spec).
@@ -362,12 +362,6 @@ namespace EvviZo
 			calendar.Dispose();
 		}
 
-		// FormAccount: the constructor's designer call, made (in the VB order) after the fields have their starting values.
-		private void wlq()
-		{
-			InitializeComponent();
-		}
-
 		// LoadMasterData, after the fee tables
 		private void woa()
 		{
@@ -386,12 +380,6 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.wmu");
 		}
 
-		// ReturnToSpecList: may the screen be left; the same question as the main window's customer buttons ask
-		private bool wov()
-		{
-			return wb();
-		}
-
 		// ReturnToSpecList: the spec the screen holds is let go (J).
 		private void wE()
 		{
@@ -399,7 +387,7 @@ namespace EvviZo
 		}
 
 		// RaiseFormHiding, wnv (before FormHiding is raised): the calendar and the item drop-down the screen opened close with it.
-		private void wnz()
+		private void ClosePopups()
 		{
 			if (frm_calendar != null)
 			{
@@ -413,13 +401,13 @@ namespace EvviZo
 		}
 
 		// DiscountTextBox_Validating, UsePointTextBox_TextChanged, FirstPayTextBox_TextChanged (after a discount/deposit entry): the amount billed, the owner's share.
-		private void wnp()
+		private void UpdateBillAmount()
 		{
-			kta = wmb();
+			kta = GetOwnerShare();
 		}
 
 		// DiscountTextBox_Validating, UsePointTextBox_TextChanged, FirstPayTextBox_TextChanged, Recalc_Changed (recalculation): the payment split as its choice says, and the amounts shown.
-		private void wnq()
+		private void ShowPaymentAmounts()
 		{
 			if (_rbtn_payment_cashall.Checked)
 			{
@@ -445,9 +433,9 @@ namespace EvviZo
 		}
 
 		// cmd_shwy_Click (after the fee display type is chosen): the fees shown again.
-		private void wox()
+		private void RefreshRyokinList()
 		{
-			a(kuw);
+			ShowRyokinList(kuw);
 		}
 
 		// ResetSheet
@@ -487,7 +475,7 @@ namespace EvviZo
 		}
 
 		// SetSpecInsurance, __n4e07408562bedb8b60ce05c1: the spec's insurance data (kuf) on the screen, and the amounts again.
-		private void v()
+		private void ShowSpecInsurance()
 		{
 			_lbl_ins_planname.Text = kuf.ins_planname;
 			_lbl_ins_no.Text = kuf.ins_no;
@@ -503,26 +491,26 @@ namespace EvviZo
 			_tbx_op_count.Text = Conversions.ToString(kuf.op_count);
 			_cbx_ins.Checked = kuf.is_use;
 			ShowDiscountBySpec();
-			wnp();
-			wnq();
+			UpdateBillAmount();
+			ShowPaymentAmounts();
 		}
 
 		// CheckDetailCount (detail count): the rows of the detail list.
-		private int wlw()
+		private int CountDetailRows()
 		{
 			return _c1fg_spec_detail.Rows.Count - _c1fg_spec_detail.Rows.Fixed;
 		}
 
 		// CheckNegativeAmounts, D (first amount): the insurance's share.
-		private int wmd()
+		private int GetInsuranceShare()
 		{
 			return CalculateInsuranceAmount(kuf.is_use);
 		}
 
 		// CheckNegativeAmounts (second amount): the owner's share, the subtotal less the discount, the points used and the insurance's share.
-		private int wmb()
+		private int GetOwnerShare()
 		{
-			return Convert.ToInt32(ksn - kuf.pt_use) - kso - wmd();
+			return Convert.ToInt32(ksn - kuf.pt_use) - kso - GetInsuranceShare();
 		}
 
 		// gb
@@ -575,7 +563,7 @@ namespace EvviZo
 		}
 
 		// cbbx_attending_SelectedIndexChanged (attending of the insurance spec)
-		private string q()
+		private string GetAttendingName()
 		{
 			return _cbbx_attending.Text;
 		}
@@ -593,7 +581,7 @@ namespace EvviZo
 		}
 
 		// FormAccount_Activated, FlexGrid_SortSetting (Activated, and the detail list's own column sort cancelled): the details in the order of their group.
-		private void I()
+		private void SortDetails()
 		{
 			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_spec_detail;
 			if (grid.Rows.Count <= grid.Rows.Fixed)
@@ -633,14 +621,8 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// RyokinButton_MouseClick (items of a fee category)
-		private System.Collections.Generic.List<string[]> a(int p0)
-		{
-			return SetCategory(p0);
-		}
-
 		// RyokinButton_MouseClick, SetKamoku: the chosen fees in the fee list (none while no fee is chosen).
-		private void a(System.Data.DataRow[] p0)
+		private void ShowRyokinList(System.Data.DataRow[] p0)
 		{
 			C1.Win.C1FlexGrid.C1FlexGrid grid = _c1fg_contents;
 			grid.Rows.Count = grid.Rows.Fixed;
@@ -722,34 +704,20 @@ namespace EvviZo
 		}
 
 		// DiscountTextBox_Validating, ChangeAmount_TextChanged, UsePointTextBox_TextChanged … (is the entered text a number; else the caller shows its message)
-		private bool wos(string text)
+		private bool IsNumeric(string text)
 		{
 			return Versioned.IsNumeric(text);
 		}
 
 		// DiscountTextBox_Validating, SecondPayTextBox_KeyPress, FlexGrid_ValidatingEdit, FlexGrid_ValidatedEdit, j, wno, ae.GetAccountValue (the number an entry holds, after wos)
-		internal int kyd(string text)
+		internal int ToInteger(string text)
 		{
 			return Versioned.IsNumeric(text) ? Conversions.ToInteger(text) : 0;
 		}
 
-		// InitToolTips: the components container the tool tips are made in.
-		private System.ComponentModel.IContainer jye
-		{
-			get { return components; }
-		}
-
-		// Controls the pieces name by their short names: the remains (ChangeAmount_TextChanged, coloured while something remains),
-		// the payment label and its copy in the payment edit panel (lbl_multi_payment_title_TextChanged, lbl_multi_payment_TextChanged), the amount of the deposit
-		// entry (wno). The balances cb and wop show (uyk, x1) have no control of their own: reading one throws.
-		private Control uyd { get { return _lbl_remain_result; } }
+		// The balances cb and wop show (uyk, x1) have no control of their own: reading one throws.
 		private Control uyk { get { throw new NotSupportedException("FormAccount.uyk"); } }
 		private Control x1 { get { throw new NotSupportedException("FormAccount.x1"); } }
-		private Control xI { get { return _lbl_multi_payment_edit; } }
-		private Control xU { get { return _lbl_multi_payment; } }
-		private Control xY { get { return _lbl_multi_payment_edit_cap; } }
-		private Control xp { get { return _lbl_multi_payment_title; } }
-		private Control xv { get { return _tbx_payback_withdrawal_amount; } }
 
 		// The names FormAccount.Accessors gives the fields of the print setting forms, the FormHiding
 		// delegate and the fee item drop-down.
@@ -827,7 +795,7 @@ namespace EvviZo
 			internal static void υ(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
-				dlg.gcy = form.kyd(sequential_no);
+				dlg.gcy = form.ToInteger(sequential_no);
 				form.PrintAccountReceipt(dlg);
 			}
 		}
@@ -839,7 +807,7 @@ namespace EvviZo
 		/// <summary>
 		/// 外税額の端数処理 (医院の設定「外税額計算の端数処理方法」に従う)
 		/// </summary>
-		internal static decimal woo(decimal tax)
+		internal static decimal RoundOutTax(decimal tax)
 		{
 			switch (global::w.ClinicSettings.GetRoundTypeByOutTax())
 			{

@@ -86,9 +86,9 @@ namespace EvviZo
                     ksp = ktm;
                 }
             }
-            else if (wos(InputBox.Text))
+            else if (IsNumeric(InputBox.Text))
             {
-                kso = kyd(InputBox.Text);
+                kso = ToInteger(InputBox.Text);
                 if (kso < 0)
                 {
                     kso = checked(kso * -1);
@@ -100,26 +100,26 @@ namespace EvviZo
                 kso = ktl;
             }
 
-            wnp();
-            wnq();
+            UpdateBillAmount();
+            ShowPaymentAmounts();
         }
 
         private void ChangeAmount_TextChanged(object sender, EventArgs e)
         {
-            if (wos(uyd.Text))
+            if (IsNumeric(_lbl_remain_result.Text))
             {
-                if (Conversions.ToInteger(uyd.Text) == 0)
+                if (Conversions.ToInteger(_lbl_remain_result.Text) == 0)
                 {
-                    uyd.ForeColor = Color.Black;
+                    _lbl_remain_result.ForeColor = Color.Black;
                 }
                 else
                 {
-                    uyd.ForeColor = Color.Red;
+                    _lbl_remain_result.ForeColor = Color.Red;
                 }
             }
             else
             {
-                uyd.ForeColor = Color.Black;
+                _lbl_remain_result.ForeColor = Color.Black;
             }
         }
 
@@ -131,9 +131,9 @@ namespace EvviZo
             }
 
             TextBox InputBox = (TextBox)sender;
-            if (wos(InputBox.Text) || InputBox.Text == "")
+            if (IsNumeric(InputBox.Text) || InputBox.Text == "")
             {
-                ksw = kyd(InputBox.Text);
+                ksw = ToInteger(InputBox.Text);
                 int Limit = 0;
                 if (kuf.is_use)
                 {
@@ -154,17 +154,17 @@ namespace EvviZo
                     ksw = Limit;
                 }
 
-                wnp();
-                wnq();
+                UpdateBillAmount();
+                ShowPaymentAmounts();
             }
         }
 
         private void FirstPayTextBox_Leave(object sender, EventArgs e)
         {
             TextBox InputBox = (TextBox)sender;
-            if (wos(InputBox.Text))
+            if (IsNumeric(InputBox.Text))
             {
-                ktb = kyd(InputBox.Text);
+                ktb = ToInteger(InputBox.Text);
             }
             else if (InputBox.Text == "")
             {
@@ -188,11 +188,11 @@ namespace EvviZo
             }
 
             TextBox InputBox = (TextBox)sender;
-            if (InputBox.Text == "" || wos(InputBox.Text))
+            if (InputBox.Text == "" || IsNumeric(InputBox.Text))
             {
-                ktb = kyd(InputBox.Text);
-                wnp();
-                wnq();
+                ktb = ToInteger(InputBox.Text);
+                UpdateBillAmount();
+                ShowPaymentAmounts();
             }
         }
 
@@ -210,7 +210,7 @@ namespace EvviZo
             {
                 e.Handled = true;
                 string NewText = InputBox.Text.Substring(0, InputBox.SelectionStart) + e.KeyChar.ToString() + InputBox.Text.Substring(checked(InputBox.SelectionStart + InputBox.SelectionLength));
-                decimal NewValue = kyd(NewText);
+                decimal NewValue = ToInteger(NewText);
                 if (kta < 0 && NewValue < kta)
                 {
                     InputBox.Text = Conversions.ToString(kta);
@@ -241,9 +241,9 @@ namespace EvviZo
         private void SecondPayTextBox_Leave(object sender, EventArgs e)
         {
             TextBox InputBox = (TextBox)sender;
-            if (wos(InputBox.Text))
+            if (IsNumeric(InputBox.Text))
             {
-                ktc = kyd(InputBox.Text);
+                ktc = ToInteger(InputBox.Text);
             }
             else if (InputBox.Text == "")
             {
@@ -267,11 +267,11 @@ namespace EvviZo
             }
 
             TextBox InputBox = (TextBox)sender;
-            if (wos(InputBox.Text) || InputBox.Text == "")
+            if (IsNumeric(InputBox.Text) || InputBox.Text == "")
             {
-                ktc = kyd(InputBox.Text);
-                wnp();
-                wnq();
+                ktc = ToInteger(InputBox.Text);
+                UpdateBillAmount();
+                ShowPaymentAmounts();
             }
         }
 
@@ -289,7 +289,7 @@ namespace EvviZo
             {
                 e.Handled = true;
                 string NewText = InputBox.Text.Substring(0, InputBox.SelectionStart) + e.KeyChar.ToString() + InputBox.Text.Substring(checked(InputBox.SelectionStart + InputBox.SelectionLength));
-                decimal NewValue = kyd(NewText);
+                decimal NewValue = ToInteger(NewText);
                 if (kta < 0 && NewValue < kta)
                 {
                     InputBox.Text = Conversions.ToString(kta);
@@ -319,8 +319,8 @@ namespace EvviZo
 
         private void InitToolTips()
         {
-            kve = new ToolTip(jye);
-            kvf = new ToolTip(jye);
+            kve = new ToolTip(components);
+            kvf = new ToolTip(components);
             kve.InitialDelay = 0;
             kvf.InitialDelay = 0;
             kve.ReshowDelay = 0;
@@ -333,7 +333,7 @@ namespace EvviZo
 
         private void Recalc_Changed(object sender, EventArgs e)
         {
-            wnq();
+            ShowPaymentAmounts();
         }
 
         private void ArrowKeys1_PreviewKeyDown(object sender, PreviewKeyDownEventArgs e)

@@ -42,7 +42,7 @@ namespace EvviZo
 
         private void cbbx_attending_SelectedIndexChanged(object sender, System.EventArgs e)
         {
-            kuf.attending = q();
+            kuf.attending = GetAttendingName();
         }
         private void qW(object sender, System.EventArgs e)
         {
@@ -84,7 +84,7 @@ namespace EvviZo
             kuf.anicom_recept_id = "";
             // All insurance fields are reset to defaults before the screen is refreshed, so values
             // from the previous claim do not carry over.
-            v();
+            ShowSpecInsurance();
             global::w.EtcFunction.ShowNotice((string)g.kk.arzo(), this);
             this.a(kuc.mf, true);
             h(false);
@@ -110,7 +110,7 @@ namespace EvviZo
             return dt;
         }
 
-        private System.Data.DataTable woi(int custid)
+        private System.Data.DataTable GetLastSpec(int custid)
         {
             System.Data.DataTable result = new System.Data.DataTable();
             try
@@ -518,7 +518,7 @@ namespace EvviZo
             }
             return false;
         }
-        private int x(int custid)
+        private int InsertVisitor(int custid)
         {
             // -1 is returned when the customer query finds no row or the insert fails.
             var sequencial_no_ = -1;
@@ -695,7 +695,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    // With no number given, the amount and ktd are shown. Otherwise, kyd(uyi5_) is
+                    // With no number given, the amount and ktd are shown. Otherwise, ToInteger(uyi5_) is
                     // called twice and the difference from kta is shown on the second line.
                     if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(uyi5_, "", false) == 0)
                     {
@@ -706,8 +706,8 @@ namespace EvviZo
                     }
                     else
                     {
-                        var _origin = kyd(uyi5_).ToString((string)g.kk.yie());
-                        var _amount = (kyd(uyi5_) - kta).ToString((string)g.kk.yie());
+                        var _origin = ToInteger(uyi5_).ToString((string)g.kk.yie());
+                        var _amount = (ToInteger(uyi5_) - kta).ToString((string)g.kk.yie());
                         _fund = ((string)g.kk.arpw()).PadRight(20 - _origin.Length) + _origin;
                         _changed = ((string)g.kk.arpx()).PadRight(20 - _amount.Length) + _amount;
                     }

@@ -492,8 +492,8 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// Runs only in mode kum 2. kxy stays true while wnz runs and is cleared in finally, even
-        /// if wnz throws.
+        /// Runs only in mode kum 2. kxy stays true while ClosePopups runs and is cleared in finally, even
+        /// if ClosePopups throws.
         /// </summary>
         internal void wnv()
         {
@@ -502,7 +502,7 @@ namespace EvviZo
                 kxy = true;
                 try
                 {
-                    wnz();
+                    ClosePopups();
                 }
                 catch (Exception ex)
                 {
@@ -520,7 +520,7 @@ namespace EvviZo
         /// Answering Yes clears kxm, so later calls return true without asking again. In every
         /// other state the call returns true.
         /// </summary>
-        internal bool wb()
+        internal bool ConfirmLeave()
         {
             bool ret = false;
             if (kum == 1 && kxm == true)
@@ -545,7 +545,7 @@ namespace EvviZo
 
         /// <summary>
         /// Opens the insurance calculation dialog. The daily limit from msg3 is used only for the
-        /// guideline method, with an inpatient count of 0 or 1, and only when msg3 passes wos.
+        /// guideline method, with an inpatient count of 0 or 1, and only when msg3 passes IsNumeric.
         /// Otherwise it stays 0.
         /// </summary>
         private void pbx_ins_payment_detail_MouseClick(object sender, MouseEventArgs e)
@@ -553,10 +553,10 @@ namespace EvviZo
 
             try
             {
-                decimal ins_upper_limit = new decimal(wmd());
+                decimal ins_upper_limit = new decimal(GetInsuranceShare());
 
                 decimal ins_upper_limit_byday_2 = 0;
-                if (kuf.method == cls_Ins.const_InsMethod_guideline_Rule && kuf.inpatient_count <= 1 && wos(kuf.msg3))
+                if (kuf.method == cls_Ins.const_InsMethod_guideline_Rule && kuf.inpatient_count <= 1 && IsNumeric(kuf.msg3))
                 {
                     ins_upper_limit_byday_2 = Conversions.ToDecimal(kuf.msg3);
                 }
@@ -600,7 +600,7 @@ namespace EvviZo
                 int kind = -1;
                 string mf = kuc.mf;
                 int edano = -1;
-                decimal amount = new decimal(kyd(xv.Text));
+                decimal amount = new decimal(ToInteger(_tbx_payback_withdrawal_amount.Text));
                 cls_common.a(kind, mf, edano, "", "", "", "", "", amount);
             }
             catch (Exception)
@@ -760,7 +760,7 @@ namespace EvviZo
         /// Writes text to a time-stamped log file in the Log folder two directories above the
         /// assembly's folder. The folder is created if missing.
         /// </summary>
-        private void E(string text)
+        private void WriteLog(string text)
         {
 
             DateTime sday = DateAndTime.Now;
@@ -811,7 +811,7 @@ namespace EvviZo
         /// <summary>
         /// Collects transfer text in kyc, creating the buffer on first use.
         /// </summary>
-        private void S(string jfurikome_str)
+        private void AppendLog(string jfurikome_str)
         {
             if (kyc == null)
             {
@@ -824,11 +824,11 @@ namespace EvviZo
         /// Writes the collected text as one log file and then discards the buffer, so the next S
         /// starts a new file. Calling this with nothing collected does nothing.
         /// </summary>
-        private void cQ()
+        private void FlushLog()
         {
             if (kyc != null)
             {
-                E(kyc.ToString());
+                WriteLog(kyc.ToString());
                 kyc = null;
             }
         }

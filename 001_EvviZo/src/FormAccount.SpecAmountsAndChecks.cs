@@ -297,7 +297,7 @@ namespace EvviZo
 					{
 						if(Operators.CompareString(planPrefix, (string)global::g.kk.yhi(), false) == 0)
 						{
-							sum = decimal.Add(Math.Round(sum, System.MidpointRounding.AwayFromZero), woo(decimal.Multiply(sum, global::w.ClinicSettings.GetTaxRate())));
+							sum = decimal.Add(Math.Round(sum, System.MidpointRounding.AwayFromZero), RoundOutTax(decimal.Multiply(sum, global::w.ClinicSettings.GetTaxRate())));
 						}
 					}
 				}
@@ -415,7 +415,7 @@ namespace EvviZo
 		internal void SetSpecInsurance(global::w.ac.DataSet_SpecIns specInsurance)
 		{
 			kuf = specInsurance;
-			v();
+			ShowSpecInsurance();
 		}
 		internal void UpdateSpecAmount(int specId, decimal amount)
 		{
@@ -447,7 +447,7 @@ namespace EvviZo
 		private bool CheckDetailCount(ref string message)
 		{
 			bool isValid = true;
-			int detailCount = wlw();
+			int detailCount = CountDetailRows();
 			if(detailCount == 0)
 			{
 				if(!message.Equals(""))
@@ -463,7 +463,7 @@ namespace EvviZo
 		private bool CheckNegativeAmounts(ref string message)
 		{
 			bool isValid = true;
-			int firstAmount = wmd();
+			int firstAmount = GetInsuranceShare();
 			if(firstAmount < 0)
 			{
 				if(!message.Equals(""))
@@ -473,7 +473,7 @@ namespace EvviZo
 				message = message + global::g.kk.asaq() + firstAmount.ToString((string)global::g.kk.yie()) + global::g.kk.asar();
 				isValid = false;
 			}
-			int secondAmount = wmb();
+			int secondAmount = GetOwnerShare();
 			if(secondAmount < 0)
 			{
 				if(!message.Equals(""))

@@ -113,7 +113,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private bool wol()
+		private bool CheckSpecTimeStamps()
 		{
 			bool result = false;
 			try
@@ -477,14 +477,14 @@ namespace EvviZo
 		private void lbl_multi_payment_title_TextChanged(object sender, EventArgs e)
 		{
 
-			xY.Text = xp.Text;
+			_lbl_multi_payment_edit_cap.Text = _lbl_multi_payment_title.Text;
 		}
 
 
 		private void lbl_multi_payment_TextChanged(object sender, EventArgs e)
 		{
 
-			xI.Text = xU.Text;
+			_lbl_multi_payment_edit.Text = _lbl_multi_payment.Text;
 		}
 
 		private void tbx_multi_account_date_Enter(object sender, EventArgs e)

@@ -128,7 +128,7 @@ namespace EvviZo
 								break;
 							case MasterDataCache.TaxType.OutTax:
 							{
-								decimal d_mo2 = FormAccount.woo(result_price * MasterDataCache.GetTaxRate());
+								decimal d_mo2 = FormAccount.RoundOutTax(result_price * MasterDataCache.GetTaxRate());
 								num5 = result_price + d_mo2;
 								break;
 							}

@@ -481,7 +481,7 @@ namespace EvviZo
 			else if (mode == MODE_ACCOUNT)
 			{
 				// 会計モード
-				if (childFormAccount.wb())
+				if (childFormAccount.ConfirmLeave())
 				{
 					m_cust_no_selected = s;
 					mode = MODE_CUSTINFO;

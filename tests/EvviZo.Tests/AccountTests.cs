@@ -231,7 +231,7 @@ namespace EvviZo.Tests.Jobs
 			ComboBox corp = (ComboBox)Reflect.Get(screen, "_cbbx_multi_payment_creditcardcorp");
 			corp.Items.Add("VISA");
 			corp.SelectedIndex = 0;
-			Assert.Equal(Reflect.Call(screen, "wmb"), Reflect.Get(screen, "kta"));
+			Assert.Equal(Reflect.Call(screen, "GetOwnerShare"), Reflect.Get(screen, "kta"));
 		}
 
 		// The accounting's own dialogs answer through their buttons (created through their wrappers): the consult day moved

@@ -77,10 +77,10 @@ namespace w
 			return last_name + (string)global::g.kk.xtr() + first_name;
 		}
 
-		// DialogEstimate.fnk_totalRyokin (which names w.EtcFunction CommonFunc): the rounding of an outer tax amount, as FormAccount.woo rounds it.
+		// DialogEstimate.fnk_totalRyokin (which names w.EtcFunction CommonFunc): the rounding of an outer tax amount, as FormAccount.RoundOutTax rounds it.
 		internal static decimal fnk_hasu_edit(decimal tax)
 		{
-			return EvviZo.FormAccount.woo(tax);
+			return EvviZo.FormAccount.RoundOutTax(tax);
 		}
 
 		// Text of an ABS1231.DLL return code.

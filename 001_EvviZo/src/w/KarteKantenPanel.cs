@@ -757,9 +757,9 @@ namespace w
                         else if (Operators.CompareString(head, (string)global::g.kk.yhi(), false) == 0)
                         {
                             // The net is rounded half away from zero, and the tax part is computed
-                            // separately by woo and then added. Any other leading character leaves
+                            // separately by RoundOutTax and then added. Any other leading character leaves
                             // the total without tax.
-                            total = Math.Round(total, MidpointRounding.AwayFromZero) + EvviZo.FormAccount.woo(total * ClinicSettings.GetTaxRate());
+                            total = Math.Round(total, MidpointRounding.AwayFromZero) + EvviZo.FormAccount.RoundOutTax(total * ClinicSettings.GetTaxRate());
                         }
                     }
                 }

@@ -117,14 +117,14 @@ namespace w
 			decimal amount;
 			if (hwp == 0)
 			{
-				amount = FormAccount.woo(taxed);
+				amount = FormAccount.RoundOutTax(taxed);
 			}
 			else
 			{
-				decimal rounded = FormAccount.woo(taxed);
+				decimal rounded = FormAccount.RoundOutTax(taxed);
 				decimal baseTaxed = Math.Round(hwo * (1 + hvt), 0, MidpointRounding.AwayFromZero);
 				decimal discount = hwp * Math.Round(taxed, 0, MidpointRounding.AwayFromZero) / baseTaxed;
-				amount = rounded - FormAccount.woo(discount * (1 + hvt));
+				amount = rounded - FormAccount.RoundOutTax(discount * (1 + hvt));
 			}
 
 			if (kind == (string)global::g.kk.yhw() && count < 2 && Information.IsNumeric(deduct))

@@ -562,7 +562,7 @@ namespace w
                     }
                     else if (Operators.CompareString(roundingMode, (string)Res.yhi(), false) == 0)
                     {
-                        total = decimal.Add(Math.Round(total, MidpointRounding.AwayFromZero), EvviZo.FormAccount.woo(decimal.Multiply(total, hvt)));
+                        total = decimal.Add(Math.Round(total, MidpointRounding.AwayFromZero), EvviZo.FormAccount.RoundOutTax(decimal.Multiply(total, hvt)));
                     }
                 }
             }

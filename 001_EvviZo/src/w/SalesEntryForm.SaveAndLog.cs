@@ -226,7 +226,7 @@ namespace w {
 
         private int GetAccountValue(string key)
         {
-            return global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.kyd(key);
+            return global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormAccount.ToInteger(key);
         }
 
         private void Button_Paint(object sender, PaintEventArgs args)
