@@ -103,7 +103,7 @@ namespace w
 			hxr.AutoPopDelay = 7000;
 			hxr.Font = new Font("MS UI Gothic", 8, FontStyle.Regular);
 			// Popupイベントをハンドル
-			hxr.Popup += hzh;
+			hxr.Popup += DetailToolTip_Popup;
 		}
 
 		/// <summary>
@@ -117,7 +117,7 @@ namespace w
 			hym.AutoPopDelay = 7000;
 			hym.Font = new Font("MS UI Gothic", 8, FontStyle.Regular);
 			// Popupイベントをハンドル
-			hym.Popup += hzi;
+			hym.Popup += SalesGridToolTip_Popup;
 		}
 
 		/// <summary>

@@ -288,7 +288,7 @@ namespace w
 						jiShubetuCD.Add(jiShubetu[j][1]);
 					}
 					DropDownItems dd = new DropDownItems(loc, hw.Width, jiShubetuName.ToArray(), jiShubetuCD.ToArray());
-					dd.FormClosed += new System.Windows.Forms.FormClosedEventHandler(a);
+					dd.FormClosed += new System.Windows.Forms.FormClosedEventHandler(DropDownItems_FormClosed);
 					dd.Show();
 				}
 				else

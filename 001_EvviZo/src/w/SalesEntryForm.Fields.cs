@@ -1,12 +1,12 @@
 namespace w
 {
 	// The fields of the sales-entry form: the controls its wrappers (SalesEntryForm.cs) stand for and the state the
-	// constructor sets (declaration order as the short names run, htr ... hzd), and its designer part wit(),
+	// constructor sets (declaration order as the short names run, htr ... hzd), and its designer part InitializeComponent(),
 	// which the constructor calls after setting the state. The controls are placed in two columns; their
 	// captions and contents are set by the code when the sale is shown.
 	internal partial class SalesEntryForm
 	{
-		private System.ComponentModel.IContainer hkf;
+		private System.ComponentModel.IContainer components;
 		private System.Windows.Forms.Label htr;
 		private System.Windows.Forms.GroupBox hts;
 		private System.Windows.Forms.ComboBox htt;
@@ -148,9 +148,9 @@ namespace w
 		private object hys;
 		private object hyz;
 
-		private void wit()
+		private void InitializeComponent()
 		{
-			this.hkf = new System.ComponentModel.Container();
+			this.components = new System.ComponentModel.Container();
 			this.htr = new System.Windows.Forms.Label();
 			this.hts = new System.Windows.Forms.GroupBox();
 			this.htt = new System.Windows.Forms.ComboBox();

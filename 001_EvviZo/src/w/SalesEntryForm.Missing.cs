@@ -6,15 +6,15 @@ namespace w
 		// NotSupportedException with its name, as EvviZo's FormConsultHistory.Missing.cs does.
 
 		// ae (Shown)
-		private void vV(object sender, System.EventArgs e)
+		private void SalesEntryForm_Shown(object sender, System.EventArgs e)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.vV");
+			throw new System.NotSupportedException("w.SalesEntryForm.SalesEntryForm_Shown");
 		}
 
 		// ae (Load)
-		private void vJ(object sender, System.EventArgs e)
+		private void SalesEntryForm_Load(object sender, System.EventArgs e)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.vJ");
+			throw new System.NotSupportedException("w.SalesEntryForm.SalesEntryForm_Load");
 		}
 
 		// unx
@@ -60,21 +60,21 @@ namespace w
 		}
 
 		// setSuperToolTip (tool tip Popup)
-		private void hzh(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		private void DetailToolTip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.hzh");
+			throw new System.NotSupportedException("w.SalesEntryForm.DetailToolTip_Popup");
 		}
 
 		// setSuperToolTip2 (tool tip Popup)
-		private void hzi(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
+		private void SalesGridToolTip_Popup(object sender, C1.Win.C1SuperTooltip.PopupEventArgs e)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.hzi");
+			throw new System.NotSupportedException("w.SalesEntryForm.SalesGridToolTip_Popup");
 		}
 
 		// CategoryButton_MouseDown (the item drop-down's FormClosed)
-		private void a(object sender, System.Windows.Forms.FormClosedEventArgs e)
+		private void DropDownItems_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.a");
+			throw new System.NotSupportedException("w.SalesEntryForm.DropDownItems_FormClosed");
 		}
 
 		// xU: reload

@@ -17,9 +17,9 @@ namespace w {
         {
             try
             {
-                if (disposing && (hkf != null))
+                if (disposing && (components != null))
                 {
-                    hkf.Dispose();
+                    components.Dispose();
                 }
             }
             finally

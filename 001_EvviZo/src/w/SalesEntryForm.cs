@@ -468,8 +468,8 @@ namespace w
 		
 		internal SalesEntryForm(System.Data.DataSet dataSet, string itemCode)
 		{
-			Shown += new System.EventHandler(vV);
-			Load += new System.EventHandler(vJ);
+			Shown += new System.EventHandler(SalesEntryForm_Shown);
+			Load += new System.EventHandler(SalesEntryForm_Load);
 			
 			hvj = null;
 			hvk = null;
@@ -567,7 +567,7 @@ namespace w
 			
 			// The designer setup runs after the field defaults above and before the data set is
 			// read, so controls exist before any value from the sale is shown.
-			wit();
+			InitializeComponent();
 			
 			hvj = dataSet;
 			// The sale header is taken from a copy of the sales table, so later edits to the
