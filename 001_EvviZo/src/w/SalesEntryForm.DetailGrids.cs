@@ -172,7 +172,7 @@ namespace w
 			e.Cancel = true;
 
 			// 細部情報を再作成する。
-			I();
+			RecreateDetailInfo();
 		}
 		#endregion
 
@@ -219,10 +219,10 @@ namespace w
 						}
 					case "判断の注意事項":
 						{
-							// The full-width percent sign is removed before hze reads the value; a
+							// The full-width percent sign is removed before ToInteger reads the value; a
 							// nonzero result gets the colour style.
 							string detailCheck = flex[e.Row, e.Col].ToString().Replace("％", "");
-							if (hze(detailCheck) != 0) {
+							if (ToInteger(detailCheck) != 0) {
 								// あれば色スタイルをかける。
 								e.Style = flex.Styles[hyb];
 							}
@@ -260,7 +260,7 @@ namespace w
 				string sMsg2 = "列：" + flex.Cols[e.Col].Name;
 				string sMsg3 = "値：" + Conversions.ToString(flex[e.Row, e.Col]);
 				string sDebugMsg = sMsg + "," + sMsg2 + "," + sMsg3 + "," + exp.Message + "," + exp.StackTrace + ",";
-				S(sDebugMsg);
+				AppendLog(sDebugMsg);
 
 				ProjectData.ClearProjectError();
 			}
@@ -268,7 +268,7 @@ namespace w
 			// 最終行の手配備考セルの場合
 			if (e.Row == flex.Rows.Count - 1) {
 				if (Operators.CompareString(flex.Cols[e.Col].Name, "手配備考", false) == 0) {
-					cQ();
+					FlushLog();
 				}
 			}
 		}
@@ -484,7 +484,7 @@ namespace w
 				} else if (Versioned.IsNumeric(val) == true) {
 					// 目標径以下としているか判定
 					int subjectVal = Math.Abs(Conversions.ToInteger(val));
-					int subjectVal2 = Math.Abs(hze(Conversions.ToString(flex[e.Row, flex.Cols.IndexOf("目標径")])));
+					int subjectVal2 = Math.Abs(ToInteger(Conversions.ToString(flex[e.Row, flex.Cols.IndexOf("目標径")])));
 					if (subjectVal > subjectVal2) {
 						subjectVal = subjectVal2;
 					}
@@ -528,7 +528,7 @@ namespace w
 		private void FBPK_onkurigomeGrid_CellChanged(object sender, EventArgs e)
 		{
 			// 細部情報を再作成する。
-			I();
+			RecreateDetailInfo();
 		}
 
 		#endregion
@@ -564,7 +564,7 @@ namespace w
 		private void isvalidJyougenFusi(object sender, RowColEventArgs e)
 		{
 			C1FlexGrid flex = (C1FlexGrid)sender;
-			int kensanUndeflag = hze(Conversions.ToString(flex[e.Row, flex.Cols.IndexOf("目標径")]));
+			int kensanUndeflag = ToInteger(Conversions.ToString(flex[e.Row, flex.Cols.IndexOf("目標径")]));
 			string jyougenbeKmtuNM = Conversions.ToString(flex[e.Row, flex.Cols.IndexOf("判断の注意事項")]);
 			int hantu100Over = Conversions.ToInteger(flex[e.Row, flex.Cols.IndexOf("墨外")]);
 			// The check only runs when 目標径 is negative.

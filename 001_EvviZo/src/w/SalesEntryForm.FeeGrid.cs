@@ -294,7 +294,7 @@ namespace w
 				else
 				{
 					hxk = hxi.Select("F" + " = " + hxm);
-					a(hxk);
+					ShowRyokinList(hxk);
 				}
 			}
 			catch (Exception ex)
@@ -384,7 +384,7 @@ namespace w
 				{
 					hxk = hxi.Select("F" + " >= " + Convert.ToString(syubetu_1) + " AND " + "F" + " <= " + Convert.ToString(syubetu_2));
 				}
-				a(hxk);
+				ShowRyokinList(hxk);
 			}
 		}
 
@@ -500,7 +500,7 @@ namespace w
 			DialogRyokinDispType f = new DialogRyokinDispType();
 			if (f.ShowDialog(this) == DialogResult.OK)
 			{
-				Z();
+				RefreshRyokinList();
 			}
 		}
 

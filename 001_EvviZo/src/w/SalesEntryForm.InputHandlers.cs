@@ -452,7 +452,7 @@ namespace w
                         while (rowEnumerator.MoveNext())
                         {
                             itemRow = (DataRow)rowEnumerator.Current;
-                            command.CommandText = this.a(slipId, itemRow, saleTime);
+                            command.CommandText = this.BuildSalesDetailInsertSql(slipId, itemRow, saleTime);
                             command.ExecuteNonQuery();
                         }
                     }
@@ -504,7 +504,7 @@ namespace w
                 Exception error = ex;
                 saved = false;
                 string errorText = error.Message;
-                E((string)Res.aune() + errorText + (string)Res.ypq() + error.StackTrace);
+                WriteLog((string)Res.aune() + errorText + (string)Res.ypq() + error.StackTrace);
                 MessageBox.Show((string)Res.aunf() + error.Message, (string)Res.aung(), MessageBoxButtons.OK, MessageBoxIcon.Error);
                 ProjectData.ClearProjectError();
             }

@@ -95,52 +95,16 @@ namespace w
 			throw new System.NotSupportedException("w.SalesEntryForm.wja");
 		}
 
-		// a (in-tax share)
-		private int a(decimal percent)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.a");
-		}
-
-		// a (out-tax share; the piece names it w, which the picture box w already names)
-		private int CalcOutTaxShare(decimal percent)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.CalcOutTaxShare");
-		}
-
-		// a
-		private int hze(decimal percent)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.hze");
-		}
-
-		// a
-		private int x(decimal percent)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.x");
-		}
-
 		// FBPK_onkurigomeGrid_OwnerDrawCell, validCheckWithMojisu, isvalidJyougenFusi (the number a cell holds)
-		private int hze(string text)
+		private int ToInteger(string text)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.hze");
+			throw new System.NotSupportedException("w.SalesEntryForm.ToInteger");
 		}
 
 		// FBPK_integratedSpecOrderDetailGrid_SortColumn, FBPK_onkurigomeGrid_CellChanged
-		private void I()
+		private void RecreateDetailInfo()
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.I");
-		}
-
-		// FBPK_onkurigomeGrid_OwnerDrawCell
-		private void S(string message)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.S");
-		}
-
-		// FBPK_onkurigomeGrid_OwnerDrawCell
-		private void cQ()
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.cQ");
+			throw new System.NotSupportedException("w.SalesEntryForm.RecreateDetailInfo");
 		}
 
 		// UpdateCustomerBalance
@@ -233,22 +197,10 @@ namespace w
 			throw new System.NotSupportedException("w.SalesEntryForm.a");
 		}
 
-		// SaveSales (a detail insert)
-		private string a(int slipId, System.Data.DataRow itemRow, System.DateTime saleTime)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.a");
-		}
-
 		// SaveSales
 		private void a(System.Data.SqlClient.SqlCommand command)
 		{
 			throw new System.NotSupportedException("w.SalesEntryForm.a");
-		}
-
-		// SaveSales (the error log)
-		private void E(string text)
-		{
-			throw new System.NotSupportedException("w.SalesEntryForm.E");
 		}
 
 		// CalcInsPaymentExTax, CalcInsPaymentInTax, CalcDeductedPaymentExTax, CalcDeductedPaymentInTax
@@ -270,15 +222,15 @@ namespace w
 		}
 
 		// CategoryButton_MouseDown, SelectRyokinByBranch
-		private void a(System.Data.DataRow[] rows)
+		private void ShowRyokinList(System.Data.DataRow[] rows)
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.a");
+			throw new System.NotSupportedException("w.SalesEntryForm.ShowRyokinList");
 		}
 
 		// btnDispType_Click
-		private void Z()
+		private void RefreshRyokinList()
 		{
-			throw new System.NotSupportedException("w.SalesEntryForm.Z");
+			throw new System.NotSupportedException("w.SalesEntryForm.RefreshRyokinList");
 		}
 	}
 }

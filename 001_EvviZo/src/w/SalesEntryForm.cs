@@ -901,12 +901,12 @@ namespace w
 					switch (hvs)
 					{
 						case ClinicSettings.TaxType.InTax:
-							functionReturnValue = a(percent);
+							functionReturnValue = CalcInsPaymentInTax(percent);
 							break;
 						
 						case ClinicSettings.TaxType.Free:
 						case ClinicSettings.TaxType.OutTax:
-							functionReturnValue = CalcOutTaxShare(percent);
+							functionReturnValue = CalcInsPaymentExTax(percent);
 							break;
 					}
 				}
@@ -915,12 +915,12 @@ namespace w
 					switch (hvs)
 					{
 						case ClinicSettings.TaxType.InTax:
-							functionReturnValue = hze(percent);
+							functionReturnValue = CalcDeductedPaymentInTax(percent);
 							break;
 						
 						case ClinicSettings.TaxType.OutTax:
 						case ClinicSettings.TaxType.Free:
-							functionReturnValue = x(percent);
+							functionReturnValue = CalcDeductedPaymentExTax(percent);
 							break;
 					}
 				}
