@@ -45,7 +45,7 @@ namespace EvviZo
 		}
 
 		// load_retuner (Load): the settings an account works with, as the account screen (FormAccount.LoadMasterData) and the
-		// sales entry (w.SalesEntryForm.xU) read them: the spec account setting the details are drawn by, the insurances.
+		// sales entry (w.SalesEntryForm.LoadMasterData) read them: the spec account setting the details are drawn by, the insurances.
 		private void input_load_common_data()
 		{
 			global::w.ClinicSettings.LoadSpecAccntSettingFromDB();

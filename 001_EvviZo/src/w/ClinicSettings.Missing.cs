@@ -18,7 +18,7 @@ namespace w
 			throw new System.NotSupportedException("w.ag.a(string)");
 		}
 
-		// Master loads of FormAccount.LoadMasterData and w.SalesEntryForm.xU.
+		// Master loads of FormAccount.LoadMasterData and w.SalesEntryForm.LoadMasterData.
 		internal static void rsz()
 		{
 			throw new System.NotSupportedException("w.ag.rsz");

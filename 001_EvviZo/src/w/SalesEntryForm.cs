@@ -597,7 +597,7 @@ namespace w
 		/// Returns true when the count query on the sales table is above zero for this sale's key.
 		/// The key is concatenated into the SQL text rather than passed as a parameter.
 		/// </summary>
-		private bool wjp()
+		private bool SalesRowExists()
 		{
 			bool functionReturnValue = false;
 			using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
@@ -668,7 +668,7 @@ namespace w
 		/// Reloads the form's data and then the shared settings. The insurance info and plan loads
 		/// run twice, once on each side of ClinicSettings.O(); keep that order when changing this sequence.
 		/// </summary>
-		private void xU()
+		private void LoadMasterData()
 		{
 			wiy();
 			wjd();
@@ -686,7 +686,7 @@ namespace w
 			ClinicSettings.W();
 		}
 		
-		private ClinicSettings.TaxType wiw()
+		private ClinicSettings.TaxType GetSalesTaxType()
 		{
 			ClinicSettings.TaxType functionReturnValue = ClinicSettings.TaxType.InTax;
 			try
@@ -752,7 +752,7 @@ namespace w
 		/// Works out the tax rate used on this sale from its stored totals and snaps it to 10%, 8%
 		/// or 5%; a rate outside those bands keeps the configured rate.
 		/// </summary>
-		private decimal a(ClinicSettings.TaxType taxType)
+		private decimal GetSalesTaxRate(ClinicSettings.TaxType taxType)
 		{
 			decimal functionReturnValue = ClinicSettings.GetTaxRate();
 			try
@@ -881,7 +881,7 @@ namespace w
 		/// becomes 0.03. Only the first character of pMethod picks the branch, and an empty method
 		/// stays empty and yields 0.
 		/// </summary>
-		private int a(bool usePMethod, string pMethod, int isCharge)
+		private int GetPayMethodCharge(bool usePMethod, string pMethod, int isCharge)
 		{
 			int functionReturnValue = 0;
 			if (usePMethod)
