@@ -28,7 +28,7 @@ namespace w
 				using (SqlDataAdapter SqlAda = new SqlDataAdapter(string.Concat(ClinicSettings.SPECIAL_ORDER_VIEW, ac.w9, ""), ac.ConnectionString1)) {
 					DataTable tb = new DataTable();
 					SqlAda.Fill(tb);
-					// If the view returns no rows, Rows[0] throws; the catch swallows it and hxo
+					// If the view returns no rows, Rows[0] throws; the catch swallows it and kyakutyakunKubun
 					// keeps its previous value.
 					detailBui = Conversions.ToString(tb.Rows[0]["細部種類"]);
 				}
@@ -59,26 +59,26 @@ namespace w
 	                
 				// 細部種類(T, S, A, D)がすべてあれば。
 				if(is_T & is_S & is_A & is_D) {
-					hxo = "「吸着ベルトあり　印刷・白毛ガーゼあり」";
+					kyakutyakunKubun = "「吸着ベルトあり　印刷・白毛ガーゼあり」";
 				// 細部種類(T, S, A, D)がすべてなければ
 				} else if(!is_T & !is_S & !is_A & !is_D) {
-					hxo = "吸着ベルトなし";
+					kyakutyakunKubun = "吸着ベルトなし";
 				// 上記以外
 				} else {
-					hxo = "「吸着ベルトあり　";
+					kyakutyakunKubun = "「吸着ベルトあり　";
 					
 					//印刷・白毛ガーゼの文字列を抜き出す
-					hxo = hxo + ((!is_T) ? "白毛ガーゼなし・" : "白毛ガーゼあり・");
-					hxo = hxo + ((!is_D) ? "印刷なし " : "印刷あり ");
+					kyakutyakunKubun = kyakutyakunKubun + ((!is_T) ? "白毛ガーゼなし・" : "白毛ガーゼあり・");
+					kyakutyakunKubun = kyakutyakunKubun + ((!is_D) ? "印刷なし " : "印刷あり ");
 					if (is_A){
-						hxo = hxo + "/アトノリ印刷あり ";
+						kyakutyakunKubun = kyakutyakunKubun + "/アトノリ印刷あり ";
 					}
 					if (is_S){
-						hxo = hxo + "/中白毛ガーゼあり ";
+						kyakutyakunKubun = kyakutyakunKubun + "/中白毛ガーゼあり ";
 					}
 				}
 				// This runs after every branch, including the "吸着ベルトなし" branch.
-				hxo = hxo + "」";
+				kyakutyakunKubun = kyakutyakunKubun + "」";
 			} catch (Exception ex) {
 				ProjectData.SetProjectError(ex);
 				Exception e = ex;
@@ -96,14 +96,14 @@ namespace w
 		private void setSuperToolTip()
 		{
 			// ツールチップオブジェクトの初期化
-			hxr = new C1.Win.C1SuperTooltip.C1SuperTooltip();
+			detailToolTip = new C1.Win.C1SuperTooltip.C1SuperTooltip();
 			// The delays are in milliseconds: the tooltip appears after 0.5 s and closes after 7
 			// s.
-			hxr.AutomaticDelay = 500;
-			hxr.AutoPopDelay = 7000;
-			hxr.Font = new Font("MS UI Gothic", 8, FontStyle.Regular);
+			detailToolTip.AutomaticDelay = 500;
+			detailToolTip.AutoPopDelay = 7000;
+			detailToolTip.Font = new Font("MS UI Gothic", 8, FontStyle.Regular);
 			// Popupイベントをハンドル
-			hxr.Popup += DetailToolTip_Popup;
+			detailToolTip.Popup += DetailToolTip_Popup;
 		}
 
 		/// <summary>
@@ -112,12 +112,12 @@ namespace w
 		private void setSuperToolTip2()
 		{
 			// ツールチップオブジェクトの初期化
-			hym = new C1.Win.C1SuperTooltip.C1SuperTooltip();
-			hym.AutomaticDelay = 500;
-			hym.AutoPopDelay = 7000;
-			hym.Font = new Font("MS UI Gothic", 8, FontStyle.Regular);
+			salesGridToolTip = new C1.Win.C1SuperTooltip.C1SuperTooltip();
+			salesGridToolTip.AutomaticDelay = 500;
+			salesGridToolTip.AutoPopDelay = 7000;
+			salesGridToolTip.Font = new Font("MS UI Gothic", 8, FontStyle.Regular);
 			// Popupイベントをハンドル
-			hym.Popup += SalesGridToolTip_Popup;
+			salesGridToolTip.Popup += SalesGridToolTip_Popup;
 		}
 
 		/// <summary>
@@ -127,7 +127,7 @@ namespace w
 		{
 			// The tooltip is hidden before the current row changes, so it does not stay on screen
 			// over a different row.
-			hxr.Hide();
+			detailToolTip.Hide();
 		}
 
 		/// <summary>
@@ -393,7 +393,7 @@ namespace w
 
 
 				// 現在のセルの値を控える
-				hyj = flex[e.Row, e.Col] != null ? Conversions.ToString(flex[e.Row, e.Col]) : "";
+				cellValueOnEnter = flex[e.Row, e.Col] != null ? Conversions.ToString(flex[e.Row, e.Col]) : "";
 
 				int col = e.Col;
 				if (col == flex.Cols.IndexOf("検査メッセージ"))
@@ -452,7 +452,7 @@ namespace w
 				// caller can keep the cell in edit.
 				if (Versioned.IsNumeric(val) == false) {
 					MessageBox.Show(val + "は、数値のみです。", "目黒C1", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
-					flex[e.Row, e.Col] = hyj; // 値を戻す
+					flex[e.Row, e.Col] = cellValueOnEnter; // 値を戻す
 					retValue = false;
 				}
 			}
@@ -478,7 +478,7 @@ namespace w
 						}
 					} else {
 						MessageBox.Show(val + "％は、数字か数字+'％'を入力してください。", "目黒C1", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
-						flex[e.Row, e.Col] = hyj; // 値を戻す
+						flex[e.Row, e.Col] = cellValueOnEnter; // 値を戻す
 						retValue = false;
 					}
 				} else if (Versioned.IsNumeric(val) == true) {
@@ -491,7 +491,7 @@ namespace w
 					flex[e.Row, e.Col] = subjectVal.ToString("0.00"); // 判断の注意事項に文字列の値を再格納
 				} else {
 					MessageBox.Show(val + "は、数字で入力してください。", "目黒C1", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
-					flex[e.Row, e.Col] = hyj; // 値を戻す
+					flex[e.Row, e.Col] = cellValueOnEnter; // 値を戻す
 					retValue = false;
 				}
 			}
@@ -501,7 +501,7 @@ namespace w
 				string val = flex[e.Row, e.Col] != null ? Conversions.ToString(flex[e.Row, e.Col]) : "";
 				if (Versioned.IsNumeric(val) == false) {
 					MessageBox.Show(val + "墨外は、数値のみです。", "目黒C1", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
-					flex[e.Row, e.Col] = hyj; // 値を戻す
+					flex[e.Row, e.Col] = cellValueOnEnter; // 値を戻す
 					retValue = false;
 				}
 			}
@@ -581,16 +581,16 @@ namespace w
 					} else {
 						// Answering No puts back the value the cell had when it was entered; Yes
 						// keeps the new value.
-						flex[e.Row, e.Col] = hyj;
+						flex[e.Row, e.Col] = cellValueOnEnter;
 					}
 				} else if (i_str == true) { // 判断の注意事項
 					if (System.Windows.Forms.MessageBox.Show("目標径は、" + kensanUndeflag.ToString("0.00") + "行数以下にして下さい。(判断%" + jyougenbeKmtuNM + ")注文書は印刷してください確かそちらに記入箇所があったと思います。", "目黒C1", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Asterisk) == System.Windows.Forms.DialogResult.Yes) {
 					} else {
-						flex[e.Row, e.Col] = hyj;
+						flex[e.Row, e.Col] = cellValueOnEnter;
 					}
 				} else if (is_minus) { // 墨外
 					if (System.Windows.Forms.MessageBox.Show("目標径は、" + kensanUndeflag.ToString("0.00") + "行数以下にして下さい。(墨外" + Conversions.ToString(hantu100Over) + ")注文書は印刷してください確かそちらに記入箇所があったと思います。", "目黒C1", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Asterisk) != System.Windows.Forms.DialogResult.Yes) {
-						flex[e.Row, e.Col] = hyj;
+						flex[e.Row, e.Col] = cellValueOnEnter;
 					}
 				}
 			}

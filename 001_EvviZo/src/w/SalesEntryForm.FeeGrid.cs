@@ -15,17 +15,17 @@ namespace w
 		{
 			int payment = 0;
 			decimal amount = wiv();
-			if (hwp == 0)
+			if (salesDiscount == 0)
 			{
 				amount = Math.Truncate(amount);
 			}
 			else
 			{
-				amount = amount - Math.Truncate(hwp * amount / hwo);
+				amount = amount - Math.Truncate(salesDiscount * amount / salesSubtotal);
 			}
 
 			decimal total = amount * rate;
-			string head = hvz.Substring(0, 1);
+			string head = insPlanCode.Substring(0, 1);
 			if (head == (string)global::g.kk.yhg())
 			{
 				payment = Convert.ToInt32(Math.Ceiling(total));
@@ -35,10 +35,10 @@ namespace w
 				payment = Convert.ToInt32(Math.Round(total, 0, MidpointRounding.AwayFromZero));
 			}
 
-			int insParam1 = Convert.ToInt32(hvk[(string)global::g.kk.ahwy()]);
-			int insParam2 = Convert.ToInt32(hvk[(string)global::g.kk.ahwx()]);
-			int insParam3 = Convert.ToInt32(hvk[(string)global::g.kk.ahww()]);
-			int max = ClinicSettings.GetInsPaymentMaxByDay(hvz, insParam1, insParam2, insParam3);
+			int insParam1 = Convert.ToInt32(saleRow[(string)global::g.kk.ahwy()]);
+			int insParam2 = Convert.ToInt32(saleRow[(string)global::g.kk.ahwx()]);
+			int insParam3 = Convert.ToInt32(saleRow[(string)global::g.kk.ahww()]);
+			int max = ClinicSettings.GetInsPaymentMaxByDay(insPlanCode, insParam1, insParam2, insParam3);
 			if (payment > max)
 			{
 				payment = max;
@@ -51,18 +51,18 @@ namespace w
 		{
 			int payment = 0;
 			decimal amount = wiv();
-			if (hwp == 0)
+			if (salesDiscount == 0)
 			{
-				amount = Math.Truncate(amount * (1 + hvt));
+				amount = Math.Truncate(amount * (1 + taxRate));
 			}
 			else
 			{
-				decimal discount = Math.Truncate(hwp * amount / hwo);
-				amount = Math.Truncate((amount - discount) * (1 + hvt));
+				decimal discount = Math.Truncate(salesDiscount * amount / salesSubtotal);
+				amount = Math.Truncate((amount - discount) * (1 + taxRate));
 			}
 
 			decimal total = amount * rate;
-			string head = hvz.Substring(0, 1);
+			string head = insPlanCode.Substring(0, 1);
 			if (head == (string)global::g.kk.yhg())
 			{
 				payment = Convert.ToInt32(Math.Ceiling(total));
@@ -72,10 +72,10 @@ namespace w
 				payment = Convert.ToInt32(Math.Round(total, 0, MidpointRounding.AwayFromZero));
 			}
 
-			int insParam1 = Convert.ToInt32(hvk[(string)global::g.kk.ahwy()]);
-			int insParam2 = Convert.ToInt32(hvk[(string)global::g.kk.ahwx()]);
-			int insParam3 = Convert.ToInt32(hvk[(string)global::g.kk.ahww()]);
-			int max = ClinicSettings.GetInsPaymentMaxByDay(hvz, insParam1, insParam2, insParam3);
+			int insParam1 = Convert.ToInt32(saleRow[(string)global::g.kk.ahwy()]);
+			int insParam2 = Convert.ToInt32(saleRow[(string)global::g.kk.ahwx()]);
+			int insParam3 = Convert.ToInt32(saleRow[(string)global::g.kk.ahww()]);
+			int max = ClinicSettings.GetInsPaymentMaxByDay(insPlanCode, insParam1, insParam2, insParam3);
 			if (payment > max)
 			{
 				payment = max;
@@ -86,13 +86,13 @@ namespace w
 		//控除額を差し引いた負担額（税抜）
 		private int CalcDeductedPaymentExTax(decimal rate)
 		{
-			string kind = Convert.ToString(hvk[(string)global::g.kk.alhp()]);
-			int count = Convert.ToInt32(hvk[(string)global::g.kk.ahwx()]);
-			string deduct = Convert.ToString(hvk[(string)global::g.kk.alhs()]);
+			string kind = Convert.ToString(saleRow[(string)global::g.kk.alhp()]);
+			int count = Convert.ToInt32(saleRow[(string)global::g.kk.ahwx()]);
+			string deduct = Convert.ToString(saleRow[(string)global::g.kk.alhs()]);
 			decimal amount = wiv();
-			if (hwp != 0)
+			if (salesDiscount != 0)
 			{
-				amount = amount - hwp * amount / hwo;
+				amount = amount - salesDiscount * amount / salesSubtotal;
 			}
 			amount = Math.Round(amount, 0, MidpointRounding.AwayFromZero);
 
@@ -110,21 +110,21 @@ namespace w
 		//控除額を差し引いた負担額（税込）
 		private int CalcDeductedPaymentInTax(decimal rate)
 		{
-			string kind = Convert.ToString(hvk[(string)global::g.kk.alhp()]);
-			int count = Convert.ToInt32(hvk[(string)global::g.kk.ahwx()]);
-			string deduct = Convert.ToString(hvk[(string)global::g.kk.alhs()]);
-			decimal taxed = wiv() * (1 + hvt);
+			string kind = Convert.ToString(saleRow[(string)global::g.kk.alhp()]);
+			int count = Convert.ToInt32(saleRow[(string)global::g.kk.ahwx()]);
+			string deduct = Convert.ToString(saleRow[(string)global::g.kk.alhs()]);
+			decimal taxed = wiv() * (1 + taxRate);
 			decimal amount;
-			if (hwp == 0)
+			if (salesDiscount == 0)
 			{
 				amount = FormAccount.RoundOutTax(taxed);
 			}
 			else
 			{
 				decimal rounded = FormAccount.RoundOutTax(taxed);
-				decimal baseTaxed = Math.Round(hwo * (1 + hvt), 0, MidpointRounding.AwayFromZero);
-				decimal discount = hwp * Math.Round(taxed, 0, MidpointRounding.AwayFromZero) / baseTaxed;
-				amount = rounded - FormAccount.RoundOutTax(discount * (1 + hvt));
+				decimal baseTaxed = Math.Round(salesSubtotal * (1 + taxRate), 0, MidpointRounding.AwayFromZero);
+				decimal discount = salesDiscount * Math.Round(taxed, 0, MidpointRounding.AwayFromZero) / baseTaxed;
+				amount = rounded - FormAccount.RoundOutTax(discount * (1 + taxRate));
 			}
 
 			if (kind == (string)global::g.kk.yhw() && count < 2 && Information.IsNumeric(deduct))
@@ -162,9 +162,9 @@ namespace w
 			switch (taxType)
 			{
 				case ClinicSettings.TaxType.InTax:
-					return RoundTax(remain * hvt / (1 + hvt), taxType);
+					return RoundTax(remain * taxRate / (1 + taxRate), taxType);
 				case ClinicSettings.TaxType.OutTax:
-					return RoundTax(remain * hvt, taxType);
+					return RoundTax(remain * taxRate, taxType);
 				default:
 					return 0;
 			}
@@ -182,7 +182,7 @@ namespace w
 			switch (taxType)
 			{
 				case ClinicSettings.TaxType.InTax:
-					switch (hvu)
+					switch (inTaxRoundType)
 					{
 						case ClinicSettings.RoundTypeByInTax.Round:
 							ret = Convert.ToInt32(Math.Round(tax, 0, MidpointRounding.AwayFromZero));
@@ -197,7 +197,7 @@ namespace w
 					break;
 				case ClinicSettings.TaxType.OutTax:
 					decimal tens = Math.Truncate(tax / 10) * 10;
-					switch (hvv)
+					switch (outTaxRoundType)
 					{
 						case ClinicSettings.RoundTypeByOutTax.Round_Ten:
 							ret = Convert.ToInt32(Math.Round(tax / 10, 0, MidpointRounding.AwayFromZero) * 10);
@@ -234,16 +234,16 @@ namespace w
 		{
 			try
 			{
-				hxi.Clear();
+				ryokinTable.Clear();
 				using (SqlConnection SQLcnn = new SqlConnection(ac.ConnectionString2))
 				{
 					SQLcnn.Open();
 
 					SqlCommand SQLcmd = new SqlCommand("SELECT * FROM " + ac.MST_RYOKIN + " ORDER BY 区分, プラン", SQLcnn);
-					hxi.Load(SQLcmd.ExecuteReader());
+					ryokinTable.Load(SQLcmd.ExecuteReader());
 				}
 
-				hxk = hxi.Select("F" + "<>'' ");
+				pickedRows = ryokinTable.Select("F" + "<>'' ");
 			}
 			catch (Exception ex)
 			{
@@ -255,13 +255,13 @@ namespace w
 		{
 			try
 			{
-				hxj.Clear();
+				ryokinCategoryTable.Clear();
 				using (SqlConnection SQLcnn = new SqlConnection(ac.ConnectionString2))
 				{
 					SQLcnn.Open();
 
 					SqlCommand SQLcmd = new SqlCommand("SELECT * FROM " + ac.MST_RYOKIN_CATEGORY+" ORDER BY 区分", SQLcnn);
-					hxj.Load(SQLcmd.ExecuteReader());
+					ryokinCategoryTable.Load(SQLcmd.ExecuteReader());
 				}
 			}
 			catch (Exception ex)
@@ -275,11 +275,11 @@ namespace w
 			try
 			{
 				System.Windows.Forms.Control hw = (System.Windows.Forms.Control)C;
-				hxm = Convert.ToInt32(hw.Tag);
+				selectedCategory = Convert.ToInt32(hw.Tag);
 				if (e.X >= hw.Width - 25)
 				{	//ドロップダウンリストを表示
 					Point loc = hw.PointToScreen(new Point(-1, hw.Height - 2));
-					List<string[]> jiShubetu = GetCategoryItems(hxm);
+					List<string[]> jiShubetu = GetCategoryItems(selectedCategory);
 					List<string> jiShubetuName = new List<string>();
 					List<string> jiShubetuCD = new List<string>();
 					for (int j = 0; j < jiShubetu.Count; j++)
@@ -293,8 +293,8 @@ namespace w
 				}
 				else
 				{
-					hxk = hxi.Select("F" + " = " + hxm);
-					ShowRyokinList(hxk);
+					pickedRows = ryokinTable.Select("F" + " = " + selectedCategory);
+					ShowRyokinList(pickedRows);
 				}
 			}
 			catch (Exception ex)
@@ -378,13 +378,13 @@ namespace w
 
 				if (brench < 9)
 				{
-					hxk = hxi.Select("F" + " >= " + Convert.ToString(syubetu_1) + " AND " + "F" + " < " + Convert.ToString(syubetu_2));
+					pickedRows = ryokinTable.Select("F" + " >= " + Convert.ToString(syubetu_1) + " AND " + "F" + " < " + Convert.ToString(syubetu_2));
 				}
 				else
 				{
-					hxk = hxi.Select("F" + " >= " + Convert.ToString(syubetu_1) + " AND " + "F" + " <= " + Convert.ToString(syubetu_2));
+					pickedRows = ryokinTable.Select("F" + " >= " + Convert.ToString(syubetu_1) + " AND " + "F" + " <= " + Convert.ToString(syubetu_2));
 				}
-				ShowRyokinList(hxk);
+				ShowRyokinList(pickedRows);
 			}
 		}
 
@@ -399,7 +399,7 @@ namespace w
 		{
 			try
 			{
-				c1FlexHaitaT.Rows.Fixed = hxn;
+				c1FlexHaitaT.Rows.Fixed = fixedRowCount;
 				for (int i = c1FlexHaitaT.Rows.Fixed; i <= c1FlexHaitaT.Rows.Count - 1; i++)
 				{
 					//ストライプ
@@ -417,8 +417,8 @@ namespace w
 				if (c1FlexHaitaT.Rows.Count > 4)
 				{
 					c1FlexHaitaT.Row = 3;
-					c1FlexHaitaT.Rows[2].Style.BackColor = hxf;		//　行に対する背景色又は特殊背景色を変更
-					c1FlexHaitaT.Rows[3].Style.BackColor = hxf;
+					c1FlexHaitaT.Rows[2].Style.BackColor = highlightBackColor;		//　行に対する背景色又は特殊背景色を変更
+					c1FlexHaitaT.Rows[3].Style.BackColor = highlightBackColor;
 				}
 
 				//セルをマージ
@@ -447,7 +447,7 @@ namespace w
 					{
 						c1FlexRing = c1FlexHaitaT.GetCellRange(i, 1, i, 4);
 						c1FlexHaitaT.MergedRanges.Add(c1FlexRing);
-						c1FlexRing.StyleNew.ForeColor = hxh;
+						c1FlexRing.StyleNew.ForeColor = detailForeColor;
 					}
 				}
 			}
@@ -463,9 +463,9 @@ namespace w
 			try
 			{
 				string hokenyaBango = "";
-				if (!Information.IsDBNull(hvk[("ホスコード")]))
+				if (!Information.IsDBNull(saleRow[("ホスコード")]))
 				{
-					hokenyaBango = Convert.ToString(hvk[("ホスコード")]);
+					hokenyaBango = Convert.ToString(saleRow[("ホスコード")]);
 				}
 
 				if (hokenyaBango != "")
@@ -509,7 +509,7 @@ namespace w
 			string str = "";
 			try
             {
-				System.Data.DataRow[] dr = hxj.Select("区分" + "=" + Convert.ToString(CD));
+				System.Data.DataRow[] dr = ryokinCategoryTable.Select("区分" + "=" + Convert.ToString(CD));
 				if (dr.Length > 0)
 				{
 					str = Convert.ToString(dr[0]["項目名称"]);
@@ -524,7 +524,7 @@ namespace w
 		private string GetCategoryNameFromCode(string CD)
 		{ 
 			int keisho = Convert.ToInt32(CD.Substring(0, 1));
-			string s = hxj.Select("区分" + "=" + Convert.ToString(keisho))[0]["項目名称"].ToString();
+			string s = ryokinCategoryTable.Select("区分" + "=" + Convert.ToString(keisho))[0]["項目名称"].ToString();
 			return s;
 		}
 
@@ -533,7 +533,7 @@ namespace w
 			string str = "";
 			try
 			{
-				System.Data.DataRow[] dr = hxj.Select("区分" + "=" + Convert.ToString(CD)+" AND "+ "行れ" + "=" + Convert.ToString(brench));
+				System.Data.DataRow[] dr = ryokinCategoryTable.Select("区分" + "=" + Convert.ToString(CD)+" AND "+ "行れ" + "=" + Convert.ToString(brench));
 			
 				if (dr.Length != 0)
 				{
@@ -550,7 +550,7 @@ namespace w
 		{
 			int keisho = Convert.ToInt32(CD.Substring(0, 1));
 			int shours=Convert.ToInt32(CD.Substring(1, 1));
-			string s = Convert.ToString(hxj.Select("区分" + "=" + Convert.ToString(keisho) + " AND " + "行れ" + "=" + Convert.ToString(shours))[0]["項目名称"]);
+			string s = Convert.ToString(ryokinCategoryTable.Select("区分" + "=" + Convert.ToString(keisho) + " AND " + "行れ" + "=" + Convert.ToString(shours))[0]["項目名称"]);
 			return s;
 		}
     }

@@ -1,7 +1,7 @@
 namespace w
 {
 	// The fields of the sales-entry form: the controls its wrappers (SalesEntryForm.cs) stand for and the state the
-	// constructor sets (declaration order as the short names run, htr ... hzd), and its designer part InitializeComponent(),
+	// constructor sets (in the order of their short names, htr ...), and its designer part InitializeComponent(),
 	// which the constructor calls after setting the state. The controls are placed in two columns; their
 	// captions and contents are set by the code when the sale is shown.
 	internal partial class SalesEntryForm
@@ -51,29 +51,29 @@ namespace w
 		private System.Windows.Forms.Button hvg;
 		private System.Windows.Forms.Label hvh;
 		private System.Windows.Forms.PictureBox hvi;
-		private System.Data.DataSet hvj;
-		private System.Data.DataRow hvk;
-		private System.Data.DataTable hvl;
+		private System.Data.DataSet salesDataSet;
+		private System.Data.DataRow saleRow;
+		private System.Data.DataTable saleDetails;
 		private int hvm;
 		private int hvn;
 		private string hvo;
 		private string hvp;
 		private string hvq;
 		private int hvr;
-		private ClinicSettings.TaxType hvs;
-		private decimal hvt;
-		private ClinicSettings.RoundTypeByInTax hvu;
-		private ClinicSettings.RoundTypeByOutTax hvv;
-		private ac.InsuranceType hvw;
+		private ClinicSettings.TaxType saleTaxType;
+		private decimal taxRate;
+		private ClinicSettings.RoundTypeByInTax inTaxRoundType;
+		private ClinicSettings.RoundTypeByOutTax outTaxRoundType;
+		private ac.InsuranceType insuranceType;
 		private int hvx;
 		private string hvy;
-		private string hvz;
+		private string insPlanCode;
 		private string hwa;
-		private int hwb;
+		private int coverageRatePercent;
 		private int hwc;
-		private decimal hwd;
-		private decimal hwe;
-		private string hwf;
+		private decimal newCardAmount;
+		private decimal newSelfRegAmount;
+		private string cardCorpBrand;
 		private string hwg;
 		private string hwh;
 		private bool hwi;
@@ -82,8 +82,8 @@ namespace w
 		private bool hwl;
 		private bool hwm;
 		private int hwn;
-		private int hwo;
-		private int hwp;
+		private int salesSubtotal;
+		private int salesDiscount;
 		private int hwq;
 		private int hwr;
 		private int hws;
@@ -93,28 +93,28 @@ namespace w
 		private int hww;
 		private int hwx;
 		private decimal hwy;
-		private int hwz;
-		private int hxa;
-		private int hxb;
+		private int cashAmount;
+		private int cardAmount;
+		private int selfRegAmount;
 		private int hxc;
 		private int hxd;
 		private bool hxe;
-		private System.Drawing.Color hxf;
+		private System.Drawing.Color highlightBackColor;
 		private System.Drawing.Color hxg;
-		private System.Drawing.Color hxh;
-		private System.Data.DataTable hxi;
-		private System.Data.DataTable hxj;
-		private System.Data.DataRow[] hxk;
+		private System.Drawing.Color detailForeColor;
+		private System.Data.DataTable ryokinTable;
+		private System.Data.DataTable ryokinCategoryTable;
+		private System.Data.DataRow[] pickedRows;
 		private System.Collections.Generic.Dictionary<int, string> hxl;
-		private int hxm;
-		private int hxn;
-		private string hxo;
+		private int selectedCategory;
+		private int fixedRowCount;
+		private string kyakutyakunKubun;
 		private System.Collections.Generic.List<object[]> hxp;
 		private object hxq;
-		private C1.Win.C1SuperTooltip.C1SuperTooltip hxr;
+		private C1.Win.C1SuperTooltip.C1SuperTooltip detailToolTip;
 		private object hxs;
 		private int hxt;
-		private bool hxu;
+		private bool salesGridToolTipEnabled;
 		private string hxx;
 		private bool hxy;
 		private int hxz;
@@ -127,24 +127,24 @@ namespace w
 		private System.Drawing.Color hyg;
 		private System.Drawing.Color hyh;
 		private System.Drawing.Color hyi;
-		private string hyj;
+		private string cellValueOnEnter;
 		private int hyk;
 		private int hyl;
-		private C1.Win.C1SuperTooltip.C1SuperTooltip hym;
-		private string hyn;
-		private string hyo;
+		private C1.Win.C1SuperTooltip.C1SuperTooltip salesGridToolTip;
+		private string dateTextOnEnter;
+		private string optionalDateTextOnEnter;
 		private int hyq;
 		private int hyr;
 		private decimal hyt;
 		private decimal hyu;
-		private string hyv;
+		private string balanceText;
 		private int hyw;
 		private int hyx;
 		private bool hyy;
-		private System.Text.StringBuilder hza;
+		private System.Text.StringBuilder logBuffer;
 		private object hzb;
 		private object hzc;
-		private bool hzd;
+		private bool isChildTenpo;
 		private object hys;
 		private object hyz;
 

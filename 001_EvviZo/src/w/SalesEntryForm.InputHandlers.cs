@@ -17,7 +17,7 @@ namespace w
     {
         private void SalesGrid_MouseEnterCell(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
         {
-            if (hxu)
+            if (salesGridToolTipEnabled)
             {
                 C1.Win.C1FlexGrid.C1FlexGrid grid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
                 int row = grid.MouseRow;
@@ -25,7 +25,7 @@ namespace w
                 if (row >= grid.Rows.Fixed && col == grid.Cols.IndexOf((string)Res.yxn()))
                 {
                     string code = Conversions.ToString(grid[row, grid.Cols.IndexOf((string)Res.ypt())]);
-                    DataRow[] found = hxi.Select((string)Res.yyw() + code);
+                    DataRow[] found = ryokinTable.Select((string)Res.yyw() + code);
                     if (found.Length > 0)
                     {
                         string note = Conversions.ToString(found[0][(string)Res.zak()]);
@@ -34,37 +34,37 @@ namespace w
                             string tipText = "";
                             tipText = (string)Res.zal();
                             tipText = tipText + (string)Res.zam() + code + (string)Res.zan() + note + (string)Res.zao() + (string)Res.zap();
-                            hym.SetToolTip(grid, tipText);
+                            salesGridToolTip.SetToolTip(grid, tipText);
                         }
                         else
                         {
-                            hym.Hide();
+                            salesGridToolTip.Hide();
                         }
                     }
                     else
                     {
-                        hym.Hide();
+                        salesGridToolTip.Hide();
                     }
                 }
                 else
                 {
-                    hym.Hide();
+                    salesGridToolTip.Hide();
                 }
             }
             else
             {
-                hym.Hide();
+                salesGridToolTip.Hide();
             }
         }
 
         private void SalesGrid_MouseLeaveCell(object sender, C1.Win.C1FlexGrid.RowColEventArgs e)
         {
-            hym.Hide();
+            salesGridToolTip.Hide();
         }
 
         private void DateTextBox_Enter(object sender, EventArgs e)
         {
-            hyn = ((TextBox)sender).Text;
+            dateTextOnEnter = ((TextBox)sender).Text;
         }
 
         private void DateTextBox_Leave(object sender, EventArgs e)
@@ -74,14 +74,14 @@ namespace w
             if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
             {
                 textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
-                hyn = "";
+                dateTextOnEnter = "";
             }
             else
             {
                 EvviZo.DialogDefault dialog = new EvviZo.DialogDefault(errorMessage, (string)Res.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 dialog.ShowDialog(this);
-                textBox.Text = hyn;
-                hyn = "";
+                textBox.Text = dateTextOnEnter;
+                dateTextOnEnter = "";
                 textBox.Focus();
             }
         }
@@ -97,7 +97,7 @@ namespace w
 
         private void EditDateTextBox_Enter(object sender, EventArgs e)
         {
-            hyn = ((TextBox)sender).Text;
+            dateTextOnEnter = ((TextBox)sender).Text;
         }
 
         private void EditDateTextBox_Leave(object sender, EventArgs e)
@@ -115,7 +115,7 @@ namespace w
                     EvviZo.DialogDefault dialog = new EvviZo.DialogDefault(message, (string)Res.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     dialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = hyn;
+                    textBox.Text = dateTextOnEnter;
                 }
             }
         }
@@ -139,8 +139,8 @@ namespace w
                 query.Append((string)Res.ypz() + Conversions.ToString(salesId));
                 query.Append((string)Res.ahub());
                 query.Append((string)Res.zhx());
-                query.Append((string)Res.zhw() + EscapeSqlLiteral(Conversions.ToString(hvk[(string)Res.zib()])) + (string)Res.ydw());
-                query.Append((string)Res.aunl() + Conversions.ToString(hvk[(string)Res.zhz()]));
+                query.Append((string)Res.zhw() + EscapeSqlLiteral(Conversions.ToString(saleRow[(string)Res.zib()])) + (string)Res.ydw());
+                query.Append((string)Res.aunl() + Conversions.ToString(saleRow[(string)Res.zhz()]));
                 query.Append((string)Res.aunm());
                 using (SqlDataAdapter adapter = new SqlDataAdapter(query.ToString(), ac.ConnectionString1))
                 {
@@ -159,7 +159,7 @@ namespace w
 
         private void InsuranceDateTextBox_Enter(object sender, EventArgs e)
         {
-            hyo = ((TextBox)sender).Text;
+            optionalDateTextOnEnter = ((TextBox)sender).Text;
         }
 
         private void InsuranceDateTextBox_Leave(object sender, EventArgs e)
@@ -176,18 +176,18 @@ namespace w
                 {
                     EvviZo.DialogDefault dialog = new EvviZo.DialogDefault(errorMessage, (string)Res.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     dialog.ShowDialog(this);
-                    textBox.Text = hyo;
+                    textBox.Text = optionalDateTextOnEnter;
                     textBox.Focus();
                 }
             }
 
-            if (Operators.CompareString(textBox.Text, hyo, false) != 0)
+            if (Operators.CompareString(textBox.Text, optionalDateTextOnEnter, false) != 0)
             {
                 if (Operators.CompareString(textBox.Text, "", false) != 0 && !Information.IsDate(textBox.Text))
                 {
                     string message = (string)Res.abmz() + DateAndTime.Now.ToString((string)Res.ydn()) + (string)Res.afua() + DateAndTime.Now.ToString((string)Res.abgt()) + (string)Res.abnc();
                     MessageBox.Show(message, (string)Res.yxp(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    textBox.Text = hyo;
+                    textBox.Text = optionalDateTextOnEnter;
                 }
                 else
                 {
@@ -202,20 +202,20 @@ namespace w
                                     textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                                 }
 
-                                hvk[(string)Res.ahsj()] = textBox.Text;
+                                saleRow[(string)Res.ahsj()] = textBox.Text;
                                 break;
                             }
 
                         case DialogResult.No:
                             {
-                                textBox.Text = hyo;
+                                textBox.Text = optionalDateTextOnEnter;
                                 textBox.Focus();
                                 break;
                             }
 
                         default:
                             {
-                                textBox.Text = hyo;
+                                textBox.Text = optionalDateTextOnEnter;
                                 break;
                             }
                     }
@@ -225,7 +225,7 @@ namespace w
 
         private void OptionalDateTextBox_Enter(object sender, EventArgs e)
         {
-            hyo = ((TextBox)sender).Text;
+            optionalDateTextOnEnter = ((TextBox)sender).Text;
         }
 
         private void OptionalDateTextBox_Leave(object sender, EventArgs e)
@@ -242,24 +242,24 @@ namespace w
                 {
                     EvviZo.DialogDefault dialog = new EvviZo.DialogDefault(errorMessage, (string)Res.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     dialog.ShowDialog(this);
-                    textBox.Text = hyo;
+                    textBox.Text = optionalDateTextOnEnter;
                     textBox.Focus();
                 }
             }
 
-            if (Operators.CompareString(textBox.Text, hyo, false) != 0 && Operators.CompareString(textBox.Text, "", false) != 0)
+            if (Operators.CompareString(textBox.Text, optionalDateTextOnEnter, false) != 0 && Operators.CompareString(textBox.Text, "", false) != 0)
             {
                 DateTime parsedDate;
                 if (!DateTime.TryParse(textBox.Text, out parsedDate))
                 {
                     string message = (string)Res.abmz() + DateTime.Now.ToString((string)Res.ydn()) + (string)Res.afua() + DateTime.Now.ToString((string)Res.abgt()) + (string)Res.abnc();
                     MessageBox.Show(message, (string)Res.yxp(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    textBox.Text = hyo;
+                    textBox.Text = optionalDateTextOnEnter;
                 }
                 else
                 {
                     textBox.Text = parsedDate.ToString((string)Res.ydn());
-                    hvk[(string)Res.ahvq()] = textBox.Text;
+                    saleRow[(string)Res.ahvq()] = textBox.Text;
                 }
             }
         }
@@ -272,7 +272,7 @@ namespace w
             this.b(ref message);
             if (Operators.CompareString(message, "", false) != 0)
             {
-                switch (hvw)
+                switch (insuranceType)
                 {
                     case ac.InsuranceType.PF:
                         {
@@ -313,7 +313,7 @@ namespace w
                     }
                     else
                     {
-                        switch (hvw)
+                        switch (insuranceType)
                         {
                             case ac.InsuranceType.PF:
                                 {
@@ -390,7 +390,7 @@ namespace w
 
         private bool HasFlagEntry()
         {
-            string[] entries = Strings.Split(Conversions.ToString(hvk[(string)Res.ahsg()]), (string)Res.zae(), -1, CompareMethod.Binary);
+            string[] entries = Strings.Split(Conversions.ToString(saleRow[(string)Res.ahsg()]), (string)Res.zae(), -1, CompareMethod.Binary);
             int start = 0;
             int last = entries.Length - 1;
             int index = start;
@@ -435,10 +435,10 @@ namespace w
                     connection.Open();
                     command = connection.CreateCommand();
                     command.Transaction = connection.BeginTransaction();
-                    salesRow = hvj.Tables[ac.TBL_SALES].Copy().Rows[0];
+                    salesRow = salesDataSet.Tables[ac.TBL_SALES].Copy().Rows[0];
                     command.CommandText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.F(salesRow) + (string)Res.algc();
                     recordId = Conversions.ToInteger(command.ExecuteScalar());
-                    command.CommandText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.GetSalesRecordSql(recordId, hvk);
+                    command.CommandText = global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.GetSalesRecordSql(recordId, saleRow);
                     command.ExecuteNonQuery();
                     saleTime = DateAndTime.Now;
                     saleTime = saleTime.AddMinutes(1.0);
@@ -448,7 +448,7 @@ namespace w
                     command.ExecuteNonQuery();
                     try
                     {
-                        rowEnumerator = hvl.Rows.GetEnumerator();
+                        rowEnumerator = saleDetails.Rows.GetEnumerator();
                         while (rowEnumerator.MoveNext())
                         {
                             itemRow = (DataRow)rowEnumerator.Current;
@@ -472,7 +472,7 @@ namespace w
                     parts[4] = (string)Res.akxu();
                     parts[5] = ac.ub;
                     parts[6] = (string)Res.acej();
-                    parts[7] = Conversions.ToString(hvk[(string)Res.zhz()]);
+                    parts[7] = Conversions.ToString(saleRow[(string)Res.zhz()]);
                     parts[8] = (string)Res.yqa();
                     command.CommandText = string.Concat(parts);
                     command.ExecuteNonQuery();
@@ -551,18 +551,18 @@ namespace w
             }
 
             string roundingMode;
-            if (hvs == ClinicSettings.TaxType.OutTax)
+            if (saleTaxType == ClinicSettings.TaxType.OutTax)
             {
-                if (hvz.Length > 0)
+                if (insPlanCode.Length > 0)
                 {
-                    roundingMode = hvz.Substring(0, 1);
+                    roundingMode = insPlanCode.Substring(0, 1);
                     if (Operators.CompareString(roundingMode, (string)Res.yhg(), false) == 0 || Operators.CompareString(roundingMode, (string)Res.yhh(), false) == 0)
                     {
-                        total = Conversion.Fix(decimal.Multiply(total, decimal.Add(decimal.One, hvt)));
+                        total = Conversion.Fix(decimal.Multiply(total, decimal.Add(decimal.One, taxRate)));
                     }
                     else if (Operators.CompareString(roundingMode, (string)Res.yhi(), false) == 0)
                     {
-                        total = decimal.Add(Math.Round(total, MidpointRounding.AwayFromZero), EvviZo.FormAccount.RoundOutTax(decimal.Multiply(total, hvt)));
+                        total = decimal.Add(Math.Round(total, MidpointRounding.AwayFromZero), EvviZo.FormAccount.RoundOutTax(decimal.Multiply(total, taxRate)));
                     }
                 }
             }
@@ -613,16 +613,16 @@ namespace w
             try
             {
                 noteText = "";
-                if (!Information.IsDBNull(hvk[(string)Res.alhl()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.alhl()]))
                 {
-                    noteText = Conversions.ToString(hvk[(string)Res.alhl()]);
+                    noteText = Conversions.ToString(saleRow[(string)Res.alhl()]);
                 }
 
                 flagText = (string)Res.absg();
-                if (!Information.IsDBNull(hvk[(string)Res.alhm()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.alhm()]))
                 {
                     object flagValue;
-                    if (!Conversions.ToBoolean(hvk[(string)Res.alhm()]))
+                    if (!Conversions.ToBoolean(saleRow[(string)Res.alhm()]))
                     {
                         flagValue = Res.ylh();
                     }
@@ -635,45 +635,45 @@ namespace w
                 }
 
                 firstCount = (string)Res.ylh();
-                if (Versioned.IsNumeric(hvk[(string)Res.alhn()]))
+                if (Versioned.IsNumeric(saleRow[(string)Res.alhn()]))
                 {
-                    firstCount = Conversions.ToString(Conversions.ToInteger(hvk[(string)Res.alhn()]));
+                    firstCount = Conversions.ToString(Conversions.ToInteger(saleRow[(string)Res.alhn()]));
                 }
 
                 secondCount = (string)Res.ylh();
-                if (Versioned.IsNumeric(hvk[(string)Res.alho()]))
+                if (Versioned.IsNumeric(saleRow[(string)Res.alho()]))
                 {
-                    secondCount = Conversions.ToString(Conversions.ToInteger(hvk[(string)Res.alho()]));
+                    secondCount = Conversions.ToString(Conversions.ToInteger(saleRow[(string)Res.alho()]));
                 }
 
                 extraText1 = "";
-                if (!Information.IsDBNull(hvk[(string)Res.alhp()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.alhp()]))
                 {
-                    extraText1 = Conversions.ToString(hvk[(string)Res.alhp()]);
+                    extraText1 = Conversions.ToString(saleRow[(string)Res.alhp()]);
                 }
 
                 extraText2 = "";
-                if (!Information.IsDBNull(hvk[(string)Res.alhq()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.alhq()]))
                 {
-                    extraText2 = Conversions.ToString(hvk[(string)Res.alhq()]);
+                    extraText2 = Conversions.ToString(saleRow[(string)Res.alhq()]);
                 }
 
                 extraText3 = "";
-                if (!Information.IsDBNull(hvk[(string)Res.alhr()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.alhr()]))
                 {
-                    extraText3 = Conversions.ToString(hvk[(string)Res.alhr()]);
+                    extraText3 = Conversions.ToString(saleRow[(string)Res.alhr()]);
                 }
 
                 extraText4 = "";
-                if (!Information.IsDBNull(hvk[(string)Res.alhs()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.alhs()]))
                 {
-                    extraText4 = Conversions.ToString(hvk[(string)Res.alhs()]);
+                    extraText4 = Conversions.ToString(saleRow[(string)Res.alhs()]);
                 }
 
                 insuranceText = "";
-                if (!Information.IsDBNull(hvk[(string)Res.ahsl()]))
+                if (!Information.IsDBNull(saleRow[(string)Res.ahsl()]))
                 {
-                    insuranceText = Conversions.ToString(hvk[(string)Res.ahsl()]);
+                    insuranceText = Conversions.ToString(saleRow[(string)Res.ahsl()]);
                 }
 
                 sql.Append((string)Res.zej() + ac.n);

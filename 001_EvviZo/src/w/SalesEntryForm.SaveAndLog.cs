@@ -61,7 +61,7 @@ namespace w {
                 }
                 else
                 {
-                    specDetail = Conversions.ToString(hvk[(string)global::g.kk.aefq()]);
+                    specDetail = Conversions.ToString(saleRow[(string)global::g.kk.aefq()]);
                 }
                 string text8 = Conversions.ToString(detailRow[(string)global::g.kk.alhi()]);
                 string text9 = Conversions.ToString(detailRow[(string)global::g.kk.ahwe()]);
@@ -153,11 +153,11 @@ namespace w {
                     (string)global::g.kk.amdg(),
                     Conversions.ToString(balance),
                     (string)global::g.kk.aaqf(),
-                    Conversions.ToString(hvk[(string)global::g.kk.abrv()]),
+                    Conversions.ToString(saleRow[(string)global::g.kk.abrv()]),
                     (string)global::g.kk.yqa()
                 });
                 cmd.ExecuteNonQuery();
-                hyv = balance.ToString((string)global::g.kk.yfx());
+                balanceText = balance.ToString((string)global::g.kk.yfx());
             }
             catch (Exception ex)
             {
@@ -208,19 +208,19 @@ namespace w {
 
         private void AppendLog(string text)
         {
-            if (hza == null)
+            if (logBuffer == null)
             {
-                hza = new StringBuilder();
+                logBuffer = new StringBuilder();
             }
-            hza.Append(text);
+            logBuffer.Append(text);
         }
 
         private void FlushLog()
         {
-            if (hza != null)
+            if (logBuffer != null)
             {
-                WriteLog(hza.ToString());
-                hza = null;
+                WriteLog(logBuffer.ToString());
+                logBuffer = null;
             }
         }
 
@@ -275,12 +275,12 @@ namespace w {
 
         private void PayMethod_Click(object sender, EventArgs args)
         {
-            EvviZo.DialogSalesEditPayMethod dialog = new EvviZo.DialogSalesEditPayMethod(hwz, hxa, hxb, hwf, hzd);
+            EvviZo.DialogSalesEditPayMethod dialog = new EvviZo.DialogSalesEditPayMethod(cashAmount, cardAmount, selfRegAmount, cardCorpBrand, isChildTenpo);
             if (dialog.ShowDialog(this) == DialogResult.OK)
             {
-                hwd = new decimal(dialog.ijg);
-                hwe = new decimal(dialog.ijh);
-                hwf = dialog.iji;
+                newCardAmount = new decimal(dialog.ijg);
+                newSelfRegAmount = new decimal(dialog.ijh);
+                cardCorpBrand = dialog.iji;
                 xZ();
                 xI();
             }
@@ -290,29 +290,29 @@ namespace w {
         {
             try
             {
-                int value1 = Conversions.ToInteger(hvk[(string)global::g.kk.ahwy()]);
-                int value2 = Conversions.ToInteger(hvk[(string)global::g.kk.ahwx()]);
-                int value3 = Conversions.ToInteger(hvk[(string)global::g.kk.ahww()]);
-                string kind = Conversions.ToString(hvk[(string)global::g.kk.alhp()]);
-                string limitText = Conversions.ToString(hvk[(string)global::g.kk.alhs()]);
+                int value1 = Conversions.ToInteger(saleRow[(string)global::g.kk.ahwy()]);
+                int value2 = Conversions.ToInteger(saleRow[(string)global::g.kk.ahwx()]);
+                int value3 = Conversions.ToInteger(saleRow[(string)global::g.kk.ahww()]);
+                string kind = Conversions.ToString(saleRow[(string)global::g.kk.alhp()]);
+                string limitText = Conversions.ToString(saleRow[(string)global::g.kk.alhs()]);
                 decimal total = new decimal(wjb());
                 decimal limit = default(decimal);
                 if (string.Equals(kind ?? "", (string)global::g.kk.yhw()) && value2 < 2 && Versioned.IsNumeric(limitText))
                 {
                     limit = Conversions.ToDecimal(limitText);
                 }
-                string insType = hvz.Substring(0, 1);
+                string insType = insPlanCode.Substring(0, 1);
                 int maxByDay;
                 if (insType == (string)global::g.kk.yhg() || insType == (string)global::g.kk.yhh())
                 {
-                    maxByDay = ClinicSettings.GetInsPaymentMaxByDay(hvz, value1, value2, value3);
+                    maxByDay = ClinicSettings.GetInsPaymentMaxByDay(insPlanCode, value1, value2, value3);
                 }
                 else
                 {
                     maxByDay = 0;
                 }
-                decimal rate = new decimal(hwb) * 0.01m;
-                EvviZo.DialogInsCalcResult dialog = new EvviZo.DialogInsCalcResult(insType, rate, new decimal(hwo), hwp, total, limit, maxByDay);
+                decimal rate = new decimal(coverageRatePercent) * 0.01m;
+                EvviZo.DialogInsCalcResult dialog = new EvviZo.DialogInsCalcResult(insType, rate, new decimal(salesSubtotal), salesDiscount, total, limit, maxByDay);
                 dialog.ShowDialog(this);
             }
             catch (Exception ex)

@@ -471,27 +471,27 @@ namespace w
 			Shown += new System.EventHandler(SalesEntryForm_Shown);
 			Load += new System.EventHandler(SalesEntryForm_Load);
 			
-			hvj = null;
-			hvk = null;
-			hvl = null;
+			salesDataSet = null;
+			saleRow = null;
+			saleDetails = null;
 			hvm = -1;
 			hvn = -1;
 			hvo = "";
 			hvp = "";
 			hvq = "";
 			hvr = 0;
-			hvt = 0.1m;
-			hvu = ClinicSettings.RoundTypeByInTax.Round;
-			hvv = ClinicSettings.RoundTypeByOutTax.Round_One;
+			taxRate = 0.1m;
+			inTaxRoundType = ClinicSettings.RoundTypeByInTax.Round;
+			outTaxRoundType = ClinicSettings.RoundTypeByOutTax.Round_One;
 			hvx = -1;
 			hvy = "";
-			hvz = "";
+			insPlanCode = "";
 			hwa = "";
-			hwb = 0;
+			coverageRatePercent = 0;
 			hwc = 0;
-			hwd = default(decimal);
-			hwe = default(decimal);
-			hwf = "";
+			newCardAmount = default(decimal);
+			newSelfRegAmount = default(decimal);
+			cardCorpBrand = "";
 			hwg = "";
 			hwh = "";
 			hwi = false;
@@ -500,8 +500,8 @@ namespace w
 			hwl = false;
 			hwm = false;
 			hwn = 1;
-			hwo = 0;
-			hwp = 0;
+			salesSubtotal = 0;
+			salesDiscount = 0;
 			hwq = 0;
 			hwr = 0;
 			hws = 0;
@@ -511,27 +511,27 @@ namespace w
 			hww = 0;
 			hwx = 0;
 			hwy = default(decimal);
-			hwz = 0;
-			hxa = 0;
-			hxb = 0;
+			cashAmount = 0;
+			cardAmount = 0;
+			selfRegAmount = 0;
 			hxc = 0;
 			hxd = 0;
 			hxe = false;
-			hxf = System.Drawing.Color.FromArgb(255, 230, 255);
+			highlightBackColor = System.Drawing.Color.FromArgb(255, 230, 255);
 			hxg = System.Drawing.Color.FromArgb(238, 255, 238);
-			hxh = System.Drawing.Color.FromArgb(0, 96, 0);
-			hxi = new System.Data.DataTable();
-			hxj = new System.Data.DataTable();
+			detailForeColor = System.Drawing.Color.FromArgb(0, 96, 0);
+			ryokinTable = new System.Data.DataTable();
+			ryokinCategoryTable = new System.Data.DataTable();
 			hxl = new System.Collections.Generic.Dictionary<int, string>();
-			hxm = -1;
-			hxn = 1;
-			hxo = "";
+			selectedCategory = -1;
+			fixedRowCount = 1;
+			kyakutyakunKubun = "";
 			hxp = new System.Collections.Generic.List<object[]>();
 			hxq = global::g.kk.zku();
-			hxr = null;
+			detailToolTip = null;
 			hxs = global::g.kk.zkn();
 			hxt = 1;
-			hxu = true;
+			salesGridToolTipEnabled = true;
 			hxx = "";
 			hxy = false;
 			hxz = 250;
@@ -544,39 +544,39 @@ namespace w
 			hyg = System.Drawing.Color.FromArgb(255, 230, 255);
 			hyh = System.Drawing.Color.FromArgb(238, 255, 238);
 			hyi = System.Drawing.Color.FromArgb(240, 240, 255);
-			hyj = "";
+			cellValueOnEnter = "";
 			hyk = 120;
 			hyl = 195;
-			hym = null;
-			hyn = "";
-			hyo = "";
+			salesGridToolTip = null;
+			dateTextOnEnter = "";
+			optionalDateTextOnEnter = "";
 			hyq = 80;
 			hyr = 10;
 			hys = null;
 			hyt = default(decimal);
 			hyu = default(decimal);
-			hyv = global::g.kk.ylh();
+			balanceText = global::g.kk.ylh();
 			hyw = -410;
 			hyx = 50;
 			hyy = true;
 			hyz = null;
-			hza = null;
+			logBuffer = null;
 			hzb = global::g.kk.zko();
 			hzc = global::g.kk.zkp();
-			hzd = false;
+			isChildTenpo = false;
 			
 			// The designer setup runs after the field defaults above and before the data set is
 			// read, so controls exist before any value from the sale is shown.
 			InitializeComponent();
 			
-			hvj = dataSet;
+			salesDataSet = dataSet;
 			// The sale header is taken from a copy of the sales table, so later edits to the
 			// passed data set do not reach it; an empty sales table throws here, since row 0 must
 			// exist.
-			hvk = hvj.Tables[ac.TBL_SALES].Copy().Rows[0];
+			saleRow = salesDataSet.Tables[ac.TBL_SALES].Copy().Rows[0];
 			// The detail lines are also copied, so the tax type and rate methods read a snapshot
 			// fixed when the dialog is built.
-			hvl = hvj.Tables[ac.TBL_SALES_DETAIL].Copy();
+			saleDetails = salesDataSet.Tables[ac.TBL_SALES_DETAIL].Copy();
 		}
 		
 		/// <summary>
@@ -604,7 +604,7 @@ namespace w
 			{
 				cn.Open();
 				System.Data.SqlClient.SqlCommand cm = cn.CreateCommand();
-				cm.CommandText = global::g.kk.yxz() + ac.TBL_SALES + global::g.kk.zia() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.zhz()]) + global::g.kk.auof();
+				cm.CommandText = global::g.kk.yxz() + ac.TBL_SALES + global::g.kk.zia() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(saleRow[(string)global::g.kk.zhz()]) + global::g.kk.auof();
 				functionReturnValue = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(cm.ExecuteScalar()) > 0;
 			}
 			return functionReturnValue;
@@ -620,16 +620,16 @@ namespace w
 			bool functionReturnValue = false;
 			try
 			{
-				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[(string)global::g.kk.aefo()]) != 0)
+				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(saleRow[(string)global::g.kk.aefo()]) != 0)
 				{
 					functionReturnValue = true;
 				}
 				
-				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(hvk[(string)global::g.kk.afdj()]))
+				if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(saleRow[(string)global::g.kk.afdj()]))
 				{
 					// Substring(0, 1) throws on an empty value; the catch then reports it and
 					// stops the later checks.
-					string firstChar = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.acfp()]).Substring(0, 1);
+					string firstChar = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(saleRow[(string)global::g.kk.acfp()]).Substring(0, 1);
 					if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhg(), false) == 0 ||
 						Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhi(), false) == 0 ||
 						Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhh(), false) == 0)
@@ -640,9 +640,9 @@ namespace w
 				
 				if (ClinicSettings.q())
 				{
-					decimal precent = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.aleb()]);
-					decimal value = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.alec()]);
-					decimal percentValue = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[(string)global::g.kk.aled()]);
+					decimal precent = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(saleRow[(string)global::g.kk.aleb()]);
+					decimal value = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(saleRow[(string)global::g.kk.alec()]);
+					decimal percentValue = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(saleRow[(string)global::g.kk.aled()]);
 					// The non-short-circuit | evaluates all three comparisons; any non-zero amount
 					// counts.
 					if (decimal.Compare(precent, 0) != 0 | decimal.Compare(value, 0) != 0 | decimal.Compare(percentValue, 0) != 0)
@@ -691,13 +691,13 @@ namespace w
 			ClinicSettings.TaxType functionReturnValue = ClinicSettings.TaxType.InTax;
 			try
 			{
-				int SummaryInTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.abau()]);
+				int SummaryInTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(saleRow[global::g.kk.abau()]);
 				// A summary value of zero means the header cannot decide the tax type, so the
 				// detail lines are inspected instead, starting from the configured tax type.
 				if (SummaryInTax == 0)
 				{
 					functionReturnValue = ClinicSettings.GetTaxType();
-					foreach (System.Data.DataRow dr in hvl.Rows)
+					foreach (System.Data.DataRow dr in saleDetails.Rows)
 					{
 						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[(string)global::g.kk.zij()]))
 						{
@@ -724,8 +724,8 @@ namespace w
 				}
 				else
 				{
-					int charge_TotalAmt = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.abas()]);
-					int deductionAmt = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.abar()]);
+					int charge_TotalAmt = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(saleRow[global::g.kk.abas()]);
+					int deductionAmt = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(saleRow[global::g.kk.abar()]);
 					
 					// When the summary in-tax value equals the charged total minus the deduction,
 					// the tax is treated as already included; otherwise it is treated as added on
@@ -761,7 +761,7 @@ namespace w
 				{
 					decimal taxIn = 0;
 					decimal taxFree = 0;
-					foreach (System.Data.DataRow dr in hvl.Rows)
+					foreach (System.Data.DataRow dr in saleDetails.Rows)
 					{
 						if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(dr[(string)global::g.kk.zij()]))
 						{
@@ -778,7 +778,7 @@ namespace w
 					if (decimal.Compare(taxIn, 0) > 0)
 					{
 						decimal totalTax = decimal.Add(taxIn, taxFree);
-						decimal charge_TotalTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[global::g.kk.abar()]);
+						decimal charge_TotalTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(saleRow[global::g.kk.abar()]);
 						// The header deduction is split between taxable and tax-free lines in
 						// proportion to their amounts. Example: taxable 8000, tax-free 2000,
 						// deduction 500 gives 500 × 8000 / 10000 = 400 taken off the taxable part,
@@ -787,7 +787,7 @@ namespace w
 						decimal taxTotal = decimal.Subtract(taxIn, deductionTax);
 						if (decimal.Compare(taxTotal, 0) > 0)
 						{
-							decimal _summaryInTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(hvk[global::g.kk.abat()]);
+							decimal _summaryInTax = Microsoft.VisualBasic.CompilerServices.Conversions.ToDecimal(saleRow[global::g.kk.abat()]);
 							decimal caclTaxRate = ClinicSettings.GetTaxRate();
 							if (taxType == ClinicSettings.TaxType.OutTax)
 							{
@@ -849,9 +849,9 @@ namespace w
 			decimal functionReturnValue = 0;
 			try
 			{
-				int transKindOfOut = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[global::g.kk.abrv()]);
-				int saleSeq = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(hvk[(string)global::g.kk.zhz()]);
-				string saleNo = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(hvk[(string)global::g.kk.zib()]);
+				int transKindOfOut = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(saleRow[global::g.kk.abrv()]);
+				int saleSeq = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(saleRow[(string)global::g.kk.zhz()]);
+				string saleNo = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(saleRow[(string)global::g.kk.zib()]);
 				
 				using (System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
 				{
@@ -898,7 +898,7 @@ namespace w
 					// Within a branch the helper depends on the tax type: in-tax uses one helper,
 					// and out-tax and tax-free share the other. Any other tax type leaves the
 					// result at 0.
-					switch (hvs)
+					switch (saleTaxType)
 					{
 						case ClinicSettings.TaxType.InTax:
 							functionReturnValue = CalcInsPaymentInTax(percent);
@@ -912,7 +912,7 @@ namespace w
 				}
 				else if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(firstChar, global::g.kk.yhi(), false) == 0)
 				{
-					switch (hvs)
+					switch (saleTaxType)
 					{
 						case ClinicSettings.TaxType.InTax:
 							functionReturnValue = CalcDeductedPaymentInTax(percent);
