@@ -86,14 +86,14 @@ using System.Drawing.Imaging;
 				}
 				if (rowaucd < 9)
 				{
-					kuw = ksl.Select("科目区分>" + kind + " And 科目区分<" + kind2);
+					_selectedRows = _ryokinTable.Select("科目区分>" + kind + " And 科目区分<" + kind2);
 				}
 				else
 				{
 					// Only this branch uses <= so the top code of the last section is included.
-					kuw = ksl.Select("科目区分>" + kind + " And 科目区分<=" + kind2);
+					_selectedRows = _ryokinTable.Select("科目区分>" + kind + " And 科目区分<=" + kind2);
 				}
-				ShowRyokinList(kuw);
+				ShowRyokinList(_selectedRows);
 			}
 		}
 
@@ -189,7 +189,7 @@ using System.Drawing.Imaging;
 			}
 			else
 			{
-				DataRow[] wdr = ksl.Select("科目区分='" + old_val + "'");
+				DataRow[] wdr = _ryokinTable.Select("科目区分='" + old_val + "'");
 				// An unknown code or a DBNull value also falls back to "0000".
 				if ((wdr.Length == 0))
 				{

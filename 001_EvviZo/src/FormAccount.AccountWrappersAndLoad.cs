@@ -999,34 +999,34 @@ namespace EvviZo
 
             // These tables are created empty here and filled by LoadRyokinMaster and
             // LoadRyokinCategoryMaster when the form loads.
-            ksl = new DataTable();
-            ksm = new DataTable();
-            ksn = 0m;
-            kso = 0;
-            ksp = 0;
+            _ryokinTable = new DataTable();
+            _ryokinCategoryTable = new DataTable();
+            _detailSubtotal = 0m;
+            _discountAmount = 0;
+            _discountRate = 0;
             ksq = 0;
             ksr = 0;
             kss = 0;
             kst = 0;
             ksu = 0;
             ksv = 0;
-            ksw = 0;
+            _depositApplied = 0;
             ksx = 0;
             ksy = 0m;
             ksz = 0;
-            kta = 0;
-            ktb = 0;
-            ktc = 0;
+            _billAmount = 0;
+            _cashPayment = 0;
+            _cardPayment = 0;
             ktd = 0;
             kte = 0;
             ktf = false;
-            // ktg starts at 0.5 as a decimal, not at zero like the neighbouring counters.
-            ktg = 0.5m;
+            // _coverageRate starts at 0.5 as a decimal, not at zero like the neighbouring counters.
+            _coverageRate = 0.5m;
             kth = 0;
             kti = 0;
             ktj = 0;
             ktk = 0;
-            ktn = false;
+            _isDiscountRate = false;
 
             // These layout values use the same APPSIZE scaling and rounding as above. For example,
             // 195 at a factor of 1.5 gives 292.5, which rounds to 292 because Math.Round rounds
@@ -1047,14 +1047,14 @@ namespace EvviZo
             kuc = new global::w.CustomerRecord();
             kud = new List<global::w.PetRecord>();
             kue = new global::w.PetRecord();
-            kuf = default(global::w.ac.DataSet_SpecIns);
+            _specIns = default(global::w.ac.DataSet_SpecIns);
             kuh = "";
-            kui = new List<FormAccount.AccountDataSet>();
+            _accountDataList = new List<FormAccount.AccountDataSet>();
             // kuj and kum start at 1. kum equal to 1 is the value that makes ReturnToSpecList run
             // its ConfirmLeave() check.
             kuj = 1;
             kuk = new Hashtable();
-            kul = false;
+            _isMulti = false;
             kum = 1;
             kun = new DataTable();
             kuo = new List<global::w.ac.DataSet_SpecDetailCopyPaste>();
@@ -1063,9 +1063,9 @@ namespace EvviZo
             kuq = false;
             kur = "";
             kuu = 0;
-            // kuy is -1 until a category button is clicked. RyokinButton_MouseClick then
+            // _categoryIndex is -1 until a category button is clicked. RyokinButton_MouseClick then
             // overwrites it with the button's category id.
-            kuy = -1;
+            _categoryIndex = -1;
             kuz = "";
             kva = "";
             kvb = "";
@@ -1096,7 +1096,7 @@ namespace EvviZo
             kvz = 0m;
             kwa = "";
             kwb = "";
-            kwc = "";
+            _textBeforeEdit = "";
             kwd = false;
             kwe = new List<object[]>();
             kwf = false;
@@ -1107,7 +1107,7 @@ namespace EvviZo
             kwk = false;
             kwl = "";
             kwm = null;
-            kwn = new List<global::w.SpecSheetData>();
+            _specSheets = new List<global::w.SpecSheetData>();
 
             // These three sizes are scaled the same way as the other layout values.
             kwo = checked((int)Math.Round((double)(10f * MDIParentStart.APPSIZE)));
@@ -1129,7 +1129,7 @@ namespace EvviZo
             kxd = 0m;
             kxe = 0m;
             kxf = 0m;
-            kxg = "";
+            _multiAccountDateBeforeEdit = "";
             kxh = 0m;
             kxi = 0m;
             kxj = "";
@@ -1137,7 +1137,7 @@ namespace EvviZo
             kxl = null;
             kxm = false;
             // The timer is created here but is not started in the constructor.
-            kxn = new System.Windows.Forms.Timer();
+            _timerTooltip = new System.Windows.Forms.Timer();
             kxo = null;
             kxp = null;
             kxq = (string)global::g.kk.zkn();
@@ -1147,14 +1147,14 @@ namespace EvviZo
             kxu = (string)global::g.kk.ashj();
             kxv = (string)global::g.kk.zko();
             kxw = (string)global::g.kk.zkp();
-            kxx = null;
+            _tickTimer = null;
             kxy = false;
             kxz = new List<string[]>();
             kya = 220;
             // This path is built from the application's startup folder followed by a fixed
             // relative part.
             kyb = string.Concat(Application.StartupPath, (string)global::g.kk.alqz());
-            kyc = null;
+            _debugLog = null;
 
             // InitializeComponent() runs after every field above has been given its starting value.
             InitializeComponent();
@@ -1277,7 +1277,7 @@ namespace EvviZo
             ClosePopups();
             // The delegate is copied to a local variable before the null check. A handler removed
             // between the check and the call then cannot cause a NullReferenceException.
-            FormAccount.FormHidingEventHandler handler = kuv;
+            FormAccount.FormHidingEventHandler handler = FormHidingEvent;
             if (handler != null)
             {
                 handler.Invoke(sender, e);
@@ -1294,34 +1294,34 @@ namespace EvviZo
         private void LoadRyokinMaster()
         {
             // The table is cleared before filling, so reloading does not duplicate rows. If the
-            // query throws, the exception is swallowed and ksl stays empty.
-            ksl.Clear();
+            // query throws, the exception is swallowed and _ryokinTable stays empty.
+            _ryokinTable.Clear();
             try
             {
                 // The query text is the prefix from g.kk.ypv() followed by the table name, run on
                 // the connection in w.ac.ConnectionString2.
                 SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN), global::w.ac.ConnectionString2);
-                adapter.Fill(ksl);
+                adapter.Fill(_ryokinTable);
             }
             catch (Exception)
             {
             }
 
-            // The default selection always runs, even after a failed fill. In that case kuw
+            // The default selection always runs, even after a failed fill. In that case _selectedRows
             // becomes an empty array rather than null.
-            kuw = ksl.Select((string)global::g.kk.zkm());
+            _selectedRows = _ryokinTable.Select((string)global::g.kk.zkm());
         }
 
         // 料金カテゴリマスタの読み込み
         private void LoadRyokinCategoryMaster()
         {
             // This is cleared before filling for the same reason as the fee table. A failed query
-            // leaves ksm empty without any error reaching the user.
-            ksm.Clear();
+            // leaves _ryokinCategoryTable empty without any error reaching the user.
+            _ryokinCategoryTable.Clear();
             try
             {
                 SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN_CATEGORY), global::w.ac.ConnectionString2);
-                adapter.Fill(ksm);
+                adapter.Fill(_ryokinCategoryTable);
             }
             catch (Exception)
             {
@@ -1351,8 +1351,8 @@ namespace EvviZo
             // and non-numeric text makes Conversions.ToInteger throw InvalidCastException.
             int categoryId = Conversions.ToInteger(button.Tag.ToString());
             // The category is recorded before the branch, so both the drop-down path and the
-            // filter path leave kuy pointing at the last category clicked.
-            kuy = categoryId;
+            // filter path leave _categoryIndex pointing at the last category clicked.
+            _categoryIndex = categoryId;
 
             // A click within 25 pixels of the button's right edge opens the item drop-down for the
             // category. A click anywhere else filters the fee rows to that category. For example,
@@ -1385,9 +1385,9 @@ namespace EvviZo
             {
                 // The category id is appended to the filter prefix to build the DataTable.Select
                 // expression. For example, category 3 produces the prefix followed by "3". The
-                // resulting rows replace kuw before they are passed on.
-                kuw = ksl.Select(string.Concat((string)global::g.kk.zef(), Conversions.ToString(categoryId)));
-                this.ShowRyokinList(kuw);
+                // resulting rows replace _selectedRows before they are passed on.
+                _selectedRows = _ryokinTable.Select(string.Concat((string)global::g.kk.zef(), Conversions.ToString(categoryId)));
+                this.ShowRyokinList(_selectedRows);
             }
         }
 

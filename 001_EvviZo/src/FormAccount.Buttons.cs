@@ -33,11 +33,11 @@ namespace EvviZo
 				MessageBox.Show(message + (string)global::g.kk.asbk(), (string)global::g.kk.asbl(), MessageBoxButtons.OK, MessageBoxIcon.Information);
 				return;
 			}
-			if (kul && !wmj())
+			if (_isMulti && !wmj())
 			{
 				return;
 			}
-			DialogAccountCertificate certificate = new DialogAccountCertificate(kta, kta - ktb - ktc - ksw, ktb + ktc, ktb, ktc, _cbbx_payment_creditcardcorp.Text, _tbx_account_date.Text, _cbbx_cashier.Text, kuf.pt_use);
+			DialogAccountCertificate certificate = new DialogAccountCertificate(_billAmount, _billAmount - _cashPayment - _cardPayment - _depositApplied, _cashPayment + _cardPayment, _cashPayment, _cardPayment, _cbbx_payment_creditcardcorp.Text, _tbx_account_date.Text, _cbbx_cashier.Text, _specIns.pt_use);
 			if (certificate.ShowDialog(this) == DialogResult.OK)
 			{
 				SaveAccount();
@@ -60,13 +60,13 @@ namespace EvviZo
 		// 現在・今回付与・サービス・使用のポイントを確かめ、サービスと使用を明細書の保険データに戻して計算し直す
 		private void ShowPointDialog()
 		{
-			DialogPoint dialog = new DialogPoint(kxi, kuf.pt, kuf.pt_service, kuf.pt_use);
+			DialogPoint dialog = new DialogPoint(kxi, _specIns.pt, _specIns.pt_service, _specIns.pt_use);
 			if (dialog.ShowDialog(this) != DialogResult.OK)
 			{
 				return;
 			}
-			kuf.pt_service = dialog.pt_service;
-			kuf.pt_use = dialog.ret_use;
+			_specIns.pt_service = dialog.pt_service;
+			_specIns.pt_use = dialog.ret_use;
 			UpdateBillAmount();
 			ShowPaymentAmounts();
 		}
@@ -75,13 +75,13 @@ namespace EvviZo
 		private void btn_ins_setting_Click(object sender, EventArgs e)
 		{
 			string date = _tbx_consultdate.Text;
-			switch (global::w.EtcFunction.GetInsType(kuf.ins_plancode))
+			switch (global::w.EtcFunction.GetInsType(_specIns.ins_plancode))
 			{
 				case global::w.ac.InsuranceType.Anicom:
-					new DialogInsAnicom(kuf, kub, date, date, false).ShowDialog(this);
+					new DialogInsAnicom(_specIns, kub, date, date, false).ShowDialog(this);
 					break;
 				case global::w.ac.InsuranceType.IPet:
-					new DialogInsIPet(kuf, ToInteger(kuf.ins_no), date, date, kuf.is_use).ShowDialog(this);
+					new DialogInsIPet(_specIns, ToInteger(_specIns.ins_no), date, date, _specIns.is_use).ShowDialog(this);
 					break;
 			}
 		}
@@ -242,18 +242,18 @@ namespace EvviZo
 		// 値引の入力を金額と率で切り替える (率のときは小計に対する割合)
 		private void btn_change_discountmethod_Click(object sender, EventArgs e)
 		{
-			ktn = !ktn;
-			_tbx_discount.Text = Conversions.ToString(ktn ? ksp : kso);
+			_isDiscountRate = !_isDiscountRate;
+			_tbx_discount.Text = Conversions.ToString(_isDiscountRate ? _discountRate : _discountAmount);
 		}
 
-		// 明細書ごとの値引の方法: この明細書 (kuf) の値引を金額と率 (discount_type が率の印) で切り替える; 会計の値引 (ktn) は
+		// 明細書ごとの値引の方法: この明細書 (_specIns) の値引を金額と率 (discount_type が率の印) で切り替える; 会計の値引 (_isDiscountRate) は
 		// そのまま
 		private void btn_change_discount_by_spec_Click(object sender, EventArgs e)
 		{
-			kuf.discount_type = kuf.discount_type == (string)global::g.kk.yzd() ? "" : (string)global::g.kk.yzd();
-			if (kuf.discount_type == (string)global::g.kk.yzd())
+			_specIns.discount_type = _specIns.discount_type == (string)global::g.kk.yzd() ? "" : (string)global::g.kk.yzd();
+			if (_specIns.discount_type == (string)global::g.kk.yzd())
 			{
-				kuf.discount = Math.Min(kuf.discount, 100m);
+				_specIns.discount = Math.Min(_specIns.discount, 100m);
 			}
 			ShowDiscountBySpec();
 		}
@@ -264,12 +264,12 @@ namespace EvviZo
 			string text = _tbx_discount_by_spec.Text.Replace((string)global::g.kk.yzd(), "");
 			if (text == "")
 			{
-				kuf.discount = 0m;
+				_specIns.discount = 0m;
 			}
 			else if (IsNumeric(text))
 			{
 				int discount = Math.Abs(ToInteger(text));
-				kuf.discount = kuf.discount_type == (string)global::g.kk.yzd() ? Math.Min(discount, 100) : discount;
+				_specIns.discount = _specIns.discount_type == (string)global::g.kk.yzd() ? Math.Min(discount, 100) : discount;
 			}
 			else
 			{
@@ -281,7 +281,7 @@ namespace EvviZo
 		// 明細書ごとの値引の欄: 値引 (率なら率の印つき)
 		private void ShowDiscountBySpec()
 		{
-			_tbx_discount_by_spec.Text = Conversions.ToString(kuf.discount) + kuf.discount_type;
+			_tbx_discount_by_spec.Text = Conversions.ToString(_specIns.discount) + _specIns.discount_type;
 		}
 
 		// 保険の 1 ページ目と 2 ページ目
@@ -374,7 +374,7 @@ namespace EvviZo
 			item.visitor_id = -1;
 			item.spec_id = -1;
 			item.sheet_no = 1;
-			foreach (FormAccount.AccountDataSet sheet in kui)
+			foreach (FormAccount.AccountDataSet sheet in _accountDataList)
 			{
 				if (sheet.pet_id == kue.w)
 				{
@@ -382,7 +382,7 @@ namespace EvviZo
 				}
 			}
 			item.ds_spec_ins = CreateSpecIns(item.sheet_no);
-			kui.Add(item);
+			_accountDataList.Add(item);
 		}
 
 		// 預り金の返金・引出
@@ -394,7 +394,7 @@ namespace EvviZo
 		// 保険を使う
 		private void cbx_ins_CheckedChanged(object sender, EventArgs e)
 		{
-			kuf.is_use = _cbx_ins.Checked;
+			_specIns.is_use = _cbx_ins.Checked;
 			UpdateBillAmount();
 			ShowPaymentAmounts();
 		}

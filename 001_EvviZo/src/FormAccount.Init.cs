@@ -536,7 +536,7 @@ namespace EvviZo
 			this._timerTooltip = new System.Windows.Forms.Timer(this.components);
 			this._superTooltipDiscount = new C1.Win.C1SuperTooltip.C1SuperTooltip();
 			this._superTooltipInsPayment = new C1.Win.C1SuperTooltip.C1SuperTooltip();
-			this._timerSelfRegister = new System.Windows.Forms.Timer(this.components);
+			this._tickTimer = new System.Windows.Forms.Timer(this.components);
 			this.SuspendLayout();
 			//
 			// btn_home

@@ -140,8 +140,8 @@ namespace EvviZo
 
 		private void OnRefreshEvent(object sender, EventArgs e)
 		{
-			// Refreshes only when kul is set. Otherwise the event does nothing.
-			if (!kul)
+			// Refreshes only when _isMulti is set. Otherwise the event does nothing.
+			if (!_isMulti)
 			{
 			}
 			else
@@ -167,13 +167,13 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// Rebuilds kui from scratch. Every error is swallowed, so a failed load leaves an empty
+		/// Rebuilds _accountDataList from scratch. Every error is swallowed, so a failed load leaves an empty
 		/// list or a partial one with no message.
 		/// </summary>
 		private void LoadAccountList(string condition, bool reload = true)
 		{
 			System.Collections.IEnumerator enumerator = null;
-			kui.Clear();
+			_accountDataList.Clear();
 			try
 			{
 				string[] array = new string[5]
@@ -207,7 +207,7 @@ namespace EvviZo
 					string text = Conversions.ToString(dataRow[(string)global::g.kk.yhm()]);
 					// Strings.Split(...)[1] needs karte_no to hold the separator. Without it,
 					// IndexOutOfRange is raised and the outer catch ends the load silently,
-					// leaving kui partly filled.
+					// leaving _accountDataList partly filled.
 					string text2 = Strings.Split(text, (string)global::g.kk.yif(), -1, CompareMethod.Binary)[1];
 					item.petname_disp = text2 + (string)global::g.kk.zfm() + Conversions.ToString(dataRow[(string)global::g.kk.yhn()]);
 					item.pet_id = Conversions.ToInteger(dataRow[(string)global::g.kk.yha()]);
@@ -227,14 +227,14 @@ namespace EvviZo
 					item.visitor_id = Conversions.ToInteger(obj);
 					item.sheet_no = Conversions.ToInteger(dataRow[(string)global::g.kk.yhs()]);
 					item.ds_spec_ins = this.a(dataRow);
-					kui.Add(item);
+					_accountDataList.Add(item);
 					if (!list.Contains(item.pet_id))
 					{
 						list.Add(item.pet_id);
 					}
 				}
 				// When neither the spec query nor any earlier row has the current pet, and no spec
-				// is selected (-1), a first sheet is made for it. That sheet also becomes kuf.
+				// is selected (-1), a first sheet is made for it. That sheet also becomes _specIns.
 				if (!list.Contains(kue.w) & global::EvviZo.My.MyProject.Forms.MDIParentStart.spec_id_selected == -1)
 				{
 					FormAccount.AccountDataSet item2 = default(FormAccount.AccountDataSet);
@@ -246,7 +246,7 @@ namespace EvviZo
 					item2.visitor_id = -1;
 					item2.sheet_no = 1;
 					item2.ds_spec_ins = CreateSpecIns(item2.sheet_no);
-					kuf = item2.ds_spec_ins;
+					_specIns = item2.ds_spec_ins;
 					System.Data.SqlClient.SqlConnection sqlConnection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
 					try
 					{
@@ -276,7 +276,7 @@ namespace EvviZo
 							sqlConnection.Dispose();
 						}
 					}
-					kui.Add(item2);
+					_accountDataList.Add(item2);
 					list.Add(kue.w);
 				}
 				System.Text.StringBuilder stringBuilder = new System.Text.StringBuilder();
@@ -324,7 +324,7 @@ namespace EvviZo
 							item3.visitor_id = Conversions.ToInteger(dataRow2[(string)global::g.kk.agna()]);
 							item3.sheet_no = 1;
 							item3.ds_spec_ins = CreateSpecIns(item3.sheet_no);
-							kui.Add(item3);
+							_accountDataList.Add(item3);
 						}
 					}
 					finally
@@ -345,17 +345,17 @@ namespace EvviZo
 				// The list is sorted by the number after the first '-' in karte_no, then by
 				// sheet_no. The renumbering below relies on this order, so that sheets of one pet
 				// are next to each other.
-				kui.Sort(new Comparison<FormAccount.AccountDataSet>(CompareAccount));
+				_accountDataList.Sort(new Comparison<FormAccount.AccountDataSet>(CompareAccount));
 				int num5 = -1;
 				int num6 = 1;
 				int num7 = 0;
-				int num8 = checked(kui.Count - 1);
+				int num8 = checked(_accountDataList.Count - 1);
 				int num9 = num7;
 				// Renumbers sheet_no as 1, 2, 3... within each run of one pet_id. This closes gaps
 				// and removes duplicates that came from the database rows and the added rows.
 				for (int j = num9; j <= num8; j = checked(j + 1))
 				{
-					FormAccount.AccountDataSet accountDataSet = kui[j];
+					FormAccount.AccountDataSet accountDataSet = _accountDataList[j];
 					int pet_id = accountDataSet.pet_id;
 					if (pet_id != num5)
 					{
@@ -364,23 +364,23 @@ namespace EvviZo
 					if (accountDataSet.sheet_no != num6)
 					{
 						accountDataSet.sheet_no = num6;
-						kui[j] = accountDataSet;
+						_accountDataList[j] = accountDataSet;
 					}
 					num5 = pet_id;
 					num6 = checked(num6 + 1);
 				}
 				int num10 = 0;
-				int num11 = checked(kui.Count - 1);
+				int num11 = checked(_accountDataList.Count - 1);
 				int num12 = num10;
 				for (int m = num12; m <= num11; m = checked(m + 1))
 				{
 					// Only sheets after the first get the sheet number added to their display
 					// name. A pet with a single sheet keeps its plain name.
-					if (kui[m].sheet_no != 1)
+					if (_accountDataList[m].sheet_no != 1)
 					{
-						FormAccount.AccountDataSet accountDataSet2 = kui[m];
-						accountDataSet2.petname_disp = accountDataSet2.petname_disp + (string)global::g.kk.afpc() + Conversions.ToString(kui[m].sheet_no) + (string)global::g.kk.yhk();
-						kui[m] = accountDataSet2;
+						FormAccount.AccountDataSet accountDataSet2 = _accountDataList[m];
+						accountDataSet2.petname_disp = accountDataSet2.petname_disp + (string)global::g.kk.afpc() + Conversions.ToString(_accountDataList[m].sheet_no) + (string)global::g.kk.yhk();
+						_accountDataList[m] = accountDataSet2;
 					}
 				}
 				__n7902699be42c8a8e46fbbb45(dataTable);
@@ -472,7 +472,7 @@ namespace EvviZo
 
 		private string GetNameById(int id)
 		{
-			string result = ksm.Select((string)global::g.kk.zef() + Conversions.ToString(id))[0][(string)global::g.kk.zei()].ToString();
+			string result = _ryokinCategoryTable.Select((string)global::g.kk.zef() + Conversions.ToString(id))[0][(string)global::g.kk.zei()].ToString();
 			return result;
 		}
 
@@ -480,7 +480,7 @@ namespace EvviZo
 		{
 			// The first character of code must be a digit. Select()[0] throws when no row matches.
 			int num = Conversions.ToInteger(code.Substring(0, 1));
-			string result = ksm.Select((string)global::g.kk.zef() + Conversions.ToString(num))[0][(string)global::g.kk.zei()].ToString();
+			string result = _ryokinCategoryTable.Select((string)global::g.kk.zef() + Conversions.ToString(num))[0][(string)global::g.kk.zei()].ToString();
 			return result;
 		}
 
@@ -489,7 +489,7 @@ namespace EvviZo
 			string result = "";
 			try
 			{
-				System.Data.DataRow[] array = ksm.Select((string)global::g.kk.zef() + Conversions.ToString(id) + (string)global::g.kk.zeg() + Conversions.ToString(subId));
+				System.Data.DataRow[] array = _ryokinCategoryTable.Select((string)global::g.kk.zef() + Conversions.ToString(id) + (string)global::g.kk.zeg() + Conversions.ToString(subId));
 				// A missing detail gives an empty string instead of an exception.
 				if (array.Length == 0)
 				{
@@ -508,7 +508,7 @@ namespace EvviZo
 		private string GetSubName(string code)
 		{
 			int num = Conversions.ToInteger(code.Substring(1, 1));
-			string result = ksm.Select((string)global::g.kk.aseo() + Conversions.ToString(num))[0][(string)global::g.kk.zeh()].ToString();
+			string result = _ryokinCategoryTable.Select((string)global::g.kk.aseo() + Conversions.ToString(num))[0][(string)global::g.kk.zeh()].ToString();
 			return result;
 		}
 
@@ -646,10 +646,10 @@ namespace EvviZo
 			int num = 0;
 			if (apply)
 			{
-				// new decimal(1,0,0,false,2) is 0.01, so a coverage_rate of 70 sets ktg to 0.70.
-				// ktg is set here, before any of the calculation helpers below are called.
-				ktg = decimal.Multiply(new decimal(kuf.coverage_rate), new decimal(1, 0, 0, false, 2));
-				string text = kuf.ins_plancode;
+				// new decimal(1,0,0,false,2) is 0.01, so a coverage_rate of 70 sets _coverageRate to 0.70.
+				// _coverageRate is set here, before any of the calculation helpers below are called.
+				_coverageRate = decimal.Multiply(new decimal(_specIns.coverage_rate), new decimal(1, 0, 0, false, 2));
+				string text = _specIns.ins_plancode;
 				// Only the first character of the plan code selects the calculation. An empty plan
 				// code matches no branch, so the result stays 0.
 				if (Operators.CompareString(text, "", false) != 0)

@@ -16,22 +16,22 @@ namespace EvviZo
 		// PhotoButton (_btn_do_last_diag_anicom_ipet Click): the diagnoses the spec's insurance data holds go back into the boxes.
 		private void btn_do_last_diag_anicom_ipet_Click(object sender, EventArgs e)
 		{
-			_tbx_diagnosis1_anicom_ipet.Text = kuf.diagnosis1;
-			_tbx_diagnosis2_anicom_ipet.Text = kuf.diagnosis2;
+			_tbx_diagnosis1_anicom_ipet.Text = _specIns.diagnosis1;
+			_tbx_diagnosis2_anicom_ipet.Text = _specIns.diagnosis2;
 		}
 
 		// CancelButton2 (_btn_do_last_diag2_pf Click): the second diagnosis and its onset date of the spec's insurance data.
 		private void btn_do_last_diag2_pf_Click(object sender, EventArgs e)
 		{
-			_tbx_diagnosis2_pf.Text = kuf.diagnosis2;
-			_tbx_onsetdate2_pf.Text = kuf.onset_date2;
+			_tbx_diagnosis2_pf.Text = _specIns.diagnosis2;
+			_tbx_onsetdate2_pf.Text = _specIns.onset_date2;
 		}
 
 		// DeleteButton2 (_btn_do_last_diag1_pf Click): the first diagnosis and its onset date of the spec's insurance data.
 		private void btn_do_last_diag1_pf_Click(object sender, EventArgs e)
 		{
-			_tbx_diagnosis1_pf.Text = kuf.diagnosis1;
-			_tbx_onsetdate1_pf.Text = kuf.onset_date1;
+			_tbx_diagnosis1_pf.Text = _specIns.diagnosis1;
+			_tbx_onsetdate1_pf.Text = _specIns.onset_date1;
 		}
 
 		// BottomButton (_btn_attending_default_page1 Click): the attending back to the list's first entry, the default.
@@ -146,8 +146,8 @@ namespace EvviZo
 		private void tbx_multi_deposit_apply_Leave(object sender, EventArgs e)
 		{
 			TextBox box = (TextBox)sender;
-			ksw = ToInteger(box.Text);
-			box.Text = ksw.ToString((string)global::g.kk.yie());
+			_depositApplied = ToInteger(box.Text);
+			box.Text = _depositApplied.ToString((string)global::g.kk.yie());
 		}
 
 		// InputTextBox (_tbx_multi_deposit_apply Enter)
@@ -184,8 +184,8 @@ namespace EvviZo
 		// AccountRadioButton1 (_rbtn_pet_multi CheckedChanged): the accounts of all the pets together.
 		private void rbtn_pet_multi_CheckedChanged(object sender, EventArgs e)
 		{
-			kul = _rbtn_pet_multi.Checked;
-			_pnl_multi.Visible = kul;
+			_isMulti = _rbtn_pet_multi.Checked;
+			_pnl_multi.Visible = _isMulti;
 			OnRefreshEvent(sender, e);
 		}
 
@@ -213,23 +213,23 @@ namespace EvviZo
 			_pnl_payment_edit.Visible = false;
 		}
 
-		// AccountComboBox1 (_cbbx_specselect_edit_disp SelectedIndexChanged): the sheet left keeps its insurance data (kuf), and
+		// AccountComboBox1 (_cbbx_specselect_edit_disp SelectedIndexChanged): the sheet left keeps its insurance data (_specIns), and
 		// the chosen sheet's is on the screen.
 		private void cbbx_specselect_edit_disp_SelectedIndexChanged(object sender, EventArgs e)
 		{
 			int index = _cbbx_specselect_edit_disp.SelectedIndex;
-			if (index < 0 || index >= kui.Count)
+			if (index < 0 || index >= _accountDataList.Count)
 			{
 				return;
 			}
-			if (kuj <= kui.Count)
+			if (kuj <= _accountDataList.Count)
 			{
-				FormAccount.AccountDataSet accountDataSet = kui[kuj - 1];
-				accountDataSet.ds_spec_ins = kuf;
-				kui[kuj - 1] = accountDataSet;
+				FormAccount.AccountDataSet accountDataSet = _accountDataList[kuj - 1];
+				accountDataSet.ds_spec_ins = _specIns;
+				_accountDataList[kuj - 1] = accountDataSet;
 			}
 			kuj = index + 1;
-			kuf = kui[index].ds_spec_ins;
+			_specIns = _accountDataList[index].ds_spec_ins;
 			ShowSpecInsurance();
 		}
 
@@ -254,35 +254,35 @@ namespace EvviZo
 		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Leave): a changed diagnosis goes into the insurance data.
 		private void tbx_diagnosis1_anicom_ipet_disp_Leave(object sender, EventArgs e)
 		{
-			if (_tbx_diagnosis1_anicom_ipet_disp.Text == kwc)
+			if (_tbx_diagnosis1_anicom_ipet_disp.Text == _textBeforeEdit)
 			{
 				return;
 			}
-			kuf.diagnosis1 = _tbx_diagnosis1_anicom_ipet_disp.Text;
+			_specIns.diagnosis1 = _tbx_diagnosis1_anicom_ipet_disp.Text;
 			_tbx_diagnosis1_anicom_ipet.Text = _tbx_diagnosis1_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox1 (_tbx_diagnosis1_anicom_ipet_disp Enter): the text before the edit.
 		private void tbx_diagnosis1_anicom_ipet_disp_Enter(object sender, EventArgs e)
 		{
-			kwc = _tbx_diagnosis1_anicom_ipet_disp.Text;
+			_textBeforeEdit = _tbx_diagnosis1_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Leave)
 		private void tbx_diagnosis2_anicom_ipet_disp_Leave(object sender, EventArgs e)
 		{
-			if (_tbx_diagnosis2_anicom_ipet_disp.Text == kwc)
+			if (_tbx_diagnosis2_anicom_ipet_disp.Text == _textBeforeEdit)
 			{
 				return;
 			}
-			kuf.diagnosis2 = _tbx_diagnosis2_anicom_ipet_disp.Text;
+			_specIns.diagnosis2 = _tbx_diagnosis2_anicom_ipet_disp.Text;
 			_tbx_diagnosis2_anicom_ipet.Text = _tbx_diagnosis2_anicom_ipet_disp.Text;
 		}
 
 		// AccountTextBox2 (_tbx_diagnosis2_anicom_ipet_disp Enter)
 		private void tbx_diagnosis2_anicom_ipet_disp_Enter(object sender, EventArgs e)
 		{
-			kwc = _tbx_diagnosis2_anicom_ipet_disp.Text;
+			_textBeforeEdit = _tbx_diagnosis2_anicom_ipet_disp.Text;
 		}
 
 		// AccountButton3 (_btn_print_specsheet_setting_only Click)
@@ -337,7 +337,7 @@ namespace EvviZo
 		// Accessors.SetDropDownItems (fee item drop-down FormClosed): the fees of the category's chosen item.
 		private void DropDownItems_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			SetKamoku(kuy, Conversions.ToInteger(frm_item.ret));
+			SetKamoku(_categoryIndex, Conversions.ToInteger(frm_item.ret));
 		}
 
 		// ShowCalendarForFirstDate (onset date calendar FormClosed; the piece names it g, which the namespace g hides): the picked day.
@@ -383,7 +383,7 @@ namespace EvviZo
 		// ReturnToSpecList: the spec the screen holds is let go (J).
 		private void wE()
 		{
-			J(kuf.spec_id);
+			J(_specIns.spec_id);
 		}
 
 		// RaiseFormHiding, wnv (before FormHiding is raised): the calendar and the item drop-down the screen opened close with it.
@@ -397,13 +397,13 @@ namespace EvviZo
 			{
 				frm_item.Close();
 			}
-			kxn.Stop();
+			_timerTooltip.Stop();
 		}
 
 		// DiscountTextBox_Validating, UsePointTextBox_TextChanged, FirstPayTextBox_TextChanged (after a discount/deposit entry): the amount billed, the owner's share.
 		private void UpdateBillAmount()
 		{
-			kta = GetOwnerShare();
+			_billAmount = GetOwnerShare();
 		}
 
 		// DiscountTextBox_Validating, UsePointTextBox_TextChanged, FirstPayTextBox_TextChanged, Recalc_Changed (recalculation): the payment split as its choice says, and the amounts shown.
@@ -411,31 +411,31 @@ namespace EvviZo
 		{
 			if (_rbtn_payment_cashall.Checked)
 			{
-				ktb = kta;
-				ktc = 0;
+				_cashPayment = _billAmount;
+				_cardPayment = 0;
 			}
 			else if (_rbtn_payment_creditcardall.Checked)
 			{
-				ktb = 0;
-				ktc = kta;
+				_cashPayment = 0;
+				_cardPayment = _billAmount;
 			}
 			else if (_rbtn_payment_none.Checked)
 			{
-				ktb = 0;
-				ktc = 0;
+				_cashPayment = 0;
+				_cardPayment = 0;
 			}
 			string format = "#,0";
-			_lbl_bill_result.Text = kta.ToString(format);
-			_lbl_payment_cash.Text = ktb.ToString(format);
-			_lbl_payment_creditcard.Text = ktc.ToString(format);
-			_lbl_payment_result.Text = (ktb + ktc + ksw).ToString(format);
-			_lbl_remain_result.Text = (kta - ktb - ktc - ksw).ToString(format);
+			_lbl_bill_result.Text = _billAmount.ToString(format);
+			_lbl_payment_cash.Text = _cashPayment.ToString(format);
+			_lbl_payment_creditcard.Text = _cardPayment.ToString(format);
+			_lbl_payment_result.Text = (_cashPayment + _cardPayment + _depositApplied).ToString(format);
+			_lbl_remain_result.Text = (_billAmount - _cashPayment - _cardPayment - _depositApplied).ToString(format);
 		}
 
 		// cmd_shwy_Click (after the fee display type is chosen): the fees shown again.
 		private void RefreshRyokinList()
 		{
-			ShowRyokinList(kuw);
+			ShowRyokinList(_selectedRows);
 		}
 
 		// ResetSheet
@@ -474,22 +474,22 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.G");
 		}
 
-		// SetSpecInsurance, __n4e07408562bedb8b60ce05c1: the spec's insurance data (kuf) on the screen, and the amounts again.
+		// SetSpecInsurance, __n4e07408562bedb8b60ce05c1: the spec's insurance data (_specIns) on the screen, and the amounts again.
 		private void ShowSpecInsurance()
 		{
-			_lbl_ins_planname.Text = kuf.ins_planname;
-			_lbl_ins_no.Text = kuf.ins_no;
-			_lbl_approval_no.Text = kuf.approval_no;
-			_tbx_diagnosis1_anicom_ipet.Text = kuf.diagnosis1;
-			_tbx_diagnosis2_anicom_ipet.Text = kuf.diagnosis2;
-			_tbx_diagnosis1_pf.Text = kuf.diagnosis1;
-			_tbx_onsetdate1_pf.Text = kuf.onset_date1;
-			_tbx_diagnosis2_pf.Text = kuf.diagnosis2;
-			_tbx_onsetdate2_pf.Text = kuf.onset_date2;
-			_tbx_outpatient_count.Text = Conversions.ToString(kuf.outpatient_count);
-			_tbx_inpatient_count.Text = Conversions.ToString(kuf.inpatient_count);
-			_tbx_op_count.Text = Conversions.ToString(kuf.op_count);
-			_cbx_ins.Checked = kuf.is_use;
+			_lbl_ins_planname.Text = _specIns.ins_planname;
+			_lbl_ins_no.Text = _specIns.ins_no;
+			_lbl_approval_no.Text = _specIns.approval_no;
+			_tbx_diagnosis1_anicom_ipet.Text = _specIns.diagnosis1;
+			_tbx_diagnosis2_anicom_ipet.Text = _specIns.diagnosis2;
+			_tbx_diagnosis1_pf.Text = _specIns.diagnosis1;
+			_tbx_onsetdate1_pf.Text = _specIns.onset_date1;
+			_tbx_diagnosis2_pf.Text = _specIns.diagnosis2;
+			_tbx_onsetdate2_pf.Text = _specIns.onset_date2;
+			_tbx_outpatient_count.Text = Conversions.ToString(_specIns.outpatient_count);
+			_tbx_inpatient_count.Text = Conversions.ToString(_specIns.inpatient_count);
+			_tbx_op_count.Text = Conversions.ToString(_specIns.op_count);
+			_cbx_ins.Checked = _specIns.is_use;
 			ShowDiscountBySpec();
 			UpdateBillAmount();
 			ShowPaymentAmounts();
@@ -504,13 +504,13 @@ namespace EvviZo
 		// CheckNegativeAmounts, D (first amount): the insurance's share.
 		private int GetInsuranceShare()
 		{
-			return CalculateInsuranceAmount(kuf.is_use);
+			return CalculateInsuranceAmount(_specIns.is_use);
 		}
 
 		// CheckNegativeAmounts (second amount): the owner's share, the subtotal less the discount, the points used and the insurance's share.
 		private int GetOwnerShare()
 		{
-			return Convert.ToInt32(ksn - kuf.pt_use) - kso - GetInsuranceShare();
+			return Convert.ToInt32(_detailSubtotal - _specIns.pt_use) - _discountAmount - GetInsuranceShare();
 		}
 
 		// gb
@@ -721,10 +721,10 @@ namespace EvviZo
 
 		// The names FormAccount.Accessors gives the fields of the print setting forms, the FormHiding
 		// delegate and the fee item drop-down.
-		private FormPrintSettingReceipt _formPrintSettingReceipt { get { return ksj; } set { ksj = value; } }
-		private FormPrintSettingBill _formPrintSettingBill { get { return ksk; } set { ksk = value; } }
-		private FormHidingEventHandler mFormHiding { get { return kuv; } set { kuv = value; } }
-		private DropDownItems __dropDownItems { get { return kux; } set { kux = value; } }
+		private FormPrintSettingReceipt _formPrintSettingReceipt { get { return _frm_printsetting_receipt; } set { _frm_printsetting_receipt = value; } }
+		private FormPrintSettingBill _formPrintSettingBill { get { return _frm_printsetting_bill; } set { _frm_printsetting_bill = value; } }
+		private FormHidingEventHandler mFormHiding { get { return FormHidingEvent; } set { FormHidingEvent = value; } }
+		private DropDownItems __dropDownItems { get { return _frm_item; } set { _frm_item = value; } }
 		private int mAccount_pet_id;
 		private int mAccount_visitor_id;
 		private int mAccount_spec_id;

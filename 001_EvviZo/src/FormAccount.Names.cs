@@ -1,10 +1,11 @@
 namespace EvviZo
 {
 	/// <summary>
-	/// The logic pieces of this class name the state fields of FormAccount.Designer.cs by their short
-	/// names, in declaration order from _colorSaved (ksg) to _debugLog, skipping the public spec_detail_copy_itemlist;
-	/// these properties join the two (the controls the pieces name by the fields themselves). Fields the constructors set (readonly in FormAccount.Designer.cs) and two whose type the code
-	/// names otherwise (kvv, kwn) are fields of their own, and so is kuf, whose members the code sets.
+	/// The logic pieces of this class name some state fields of FormAccount.Designer.cs by short names, joined here in
+	/// declaration order from _colorSaved (ksg) to _debugLog, skipping the public spec_detail_copy_itemlist (the controls,
+	/// and the state fields whose use shows what they hold, the pieces name by the fields themselves). Fields the
+	/// constructors set (readonly in FormAccount.Designer.cs) and two whose type the code names otherwise (kvv, _specSheets)
+	/// are fields of their own.
 	/// </summary>
 	public partial class FormAccount
 	{
@@ -23,39 +24,24 @@ namespace EvviZo
 		private global::System.Drawing.Color kse;
 		private static readonly string ksf;
 		private global::System.Drawing.Color ksg { get { return _colorSaved; } set { _colorSaved = value; } }
-		private FormCalendar ksh { get { return _frm_calendar; } set { _frm_calendar = value; } }
-		private FormPrintSettingSpecSheet ksi { get { return _frm_printsetting_specsheet; } set { _frm_printsetting_specsheet = value; } }
-		private FormPrintSettingReceipt ksj { get { return _frm_printsetting_receipt; } set { _frm_printsetting_receipt = value; } }
-		private FormPrintSettingBill ksk { get { return _frm_printsetting_bill; } set { _frm_printsetting_bill = value; } }
-		private global::System.Data.DataTable ksl { get { return _dtSpec; } set { _dtSpec = value; } }
-		private global::System.Data.DataTable ksm { get { return _dtSpecDetail; } set { _dtSpecDetail = value; } }
-		private decimal ksn { get { return _detailSubtotal; } set { _detailSubtotal = value; } }
-		private int kso { get { return _customerId; } set { _customerId = value; } }
-		private int ksp { get { return _petId; } set { _petId = value; } }
 		private int ksq { get { return _karteNo; } set { _karteNo = value; } }
 		private int ksr { get { return _consultNo; } set { _consultNo = value; } }
 		private int kss { get { return _specNo; } set { _specNo = value; } }
 		private int kst { get { return _attendingId; } set { _attendingId = value; } }
 		private int ksu { get { return _cashierId; } set { _cashierId = value; } }
 		private int ksv { get { return _insuranceId; } set { _insuranceId = value; } }
-		private int ksw { get { return _insPlanId; } set { _insPlanId = value; } }
 		private int ksx { get { return _copaymentRate; } set { _copaymentRate = value; } }
 		private decimal ksy { get { return _insurancePayment; } set { _insurancePayment = value; } }
 		private int ksz { get { return _outpatientCount; } set { _outpatientCount = value; } }
-		private int kta { get { return _inpatientCount; } set { _inpatientCount = value; } }
-		private int ktb { get { return _opCount; } set { _opCount = value; } }
-		private int ktc { get { return _outpatientLimit; } set { _outpatientLimit = value; } }
 		private int ktd { get { return _inpatientLimit; } set { _inpatientLimit = value; } }
 		private int kte { get { return _opLimit; } set { _opLimit = value; } }
 		private bool ktf { get { return _isUseIns; } set { _isUseIns = value; } }
-		private decimal ktg { get { return _copayment; } set { _copayment = value; } }
 		private int kth { get { return _specIndex; } set { _specIndex = value; } }
 		private int kti { get { return _specCount; } set { _specCount = value; } }
 		private int ktj { get { return _pageIndex; } set { _pageIndex = value; } }
 		private int ktk { get { return _selectedRow; } set { _selectedRow = value; } }
 		private int ktl { get { return _dispType; } set { _dispType = value; } }
 		private int ktm { get { return _petDispType; } set { _petDispType = value; } }
-		private bool ktn { get { return _isLoading; } set { _isLoading = value; } }
 		private int ktq { get { return _discountType; } set { _discountType = value; } }
 		private int ktr { get { return _taxType; } set { _taxType = value; } }
 		private int kts { get { return _roundType; } set { _roundType = value; } }
@@ -71,12 +57,9 @@ namespace EvviZo
 		private global::w.CustomerRecord kuc { get { return _customer; } set { _customer = value; } }
 		private global::System.Collections.Generic.List<global::w.PetRecord> kud { get { return _specList; } set { _specList = value; } }
 		private global::w.PetRecord kue { get { return _editingSpec; } set { _editingSpec = value; } }
-		private global::w.ac.DataSet_SpecIns kuf;
 		private string kuh { get { return _insuranceName; } set { _insuranceName = value; } }
-		private global::System.Collections.Generic.List<FormAccount.AccountDataSet> kui { get { return _accountDataList; } set { _accountDataList = value; } }
 		private int kuj { get { return _accountIndex; } set { _accountIndex = value; } }
 		private global::System.Collections.Hashtable kuk { get { return _itemTable; } set { _itemTable = value; } }
-		private bool kul { get { return _isMulti; } set { _isMulti = value; } }
 		private int kum { get { return _multiScrollOffset; } set { _multiScrollOffset = value; } }
 		private global::System.Data.DataTable kun { get { return _dtSpecSet; } set { _dtSpecSet = value; } }
 		private global::System.Collections.Generic.List<global::w.ac.DataSet_SpecDetailCopyPaste> kuo { get { return specDetailCopyList; } set { specDetailCopyList = value; } }
@@ -84,10 +67,6 @@ namespace EvviZo
 		private bool kuq { get { return _isClosing; } set { _isClosing = value; } }
 		private string kur { get { return _consultDateText; } set { _consultDateText = value; } }
 		private int kuu { get { return _returnMode; } set { _returnMode = value; } }
-		private FormAccount.FormHidingEventHandler kuv { get { return FormHidingEvent; } set { FormHidingEvent = value; } }
-		private global::System.Data.DataRow[] kuw { get { return _selectedRows; } set { _selectedRows = value; } }
-		private DropDownItems kux { get { return _frm_item; } set { _frm_item = value; } }
-		private int kuy { get { return _categoryIndex; } set { _categoryIndex = value; } }
 		private string kuz { get { return _diagnosis1; } set { _diagnosis1 = value; } }
 		private string kva { get { return _diagnosis2; } set { _diagnosis2 = value; } }
 		private string kvb { get { return _approvalNo; } set { _approvalNo = value; } }
@@ -116,7 +95,6 @@ namespace EvviZo
 		private decimal kvz { get { return _changeAmount; } set { _changeAmount = value; } }
 		private string kwa { get { return _receiptAddressee; } set { _receiptAddressee = value; } }
 		private string kwb { get { return _billName; } set { _billName = value; } }
-		private string kwc { get { return _billComment; } set { _billComment = value; } }
 		private bool kwd { get { return _isPrinted; } set { _isPrinted = value; } }
 		private global::System.Collections.Generic.List<object[]> kwe { get { return _printItems; } set { _printItems = value; } }
 		private bool kwf { get { return _isTaxIncluded; } set { _isTaxIncluded = value; } }
@@ -127,7 +105,7 @@ namespace EvviZo
 		private bool kwk { get { return _isUserFlag2; } set { _isUserFlag2 = value; } }
 		private string kwl { get { return _tabooText; } set { _tabooText = value; } }
 		private global::System.Data.DataTable kwm { get { return _dtMultiSpec; } set { _dtMultiSpec = value; } }
-		private global::System.Collections.Generic.List<global::w.SpecSheetData> kwn;
+		private global::System.Collections.Generic.List<global::w.SpecSheetData> _specSheets;
 		private int kwo;
 		private int kwp;
 		private int kwq;
@@ -146,14 +124,12 @@ namespace EvviZo
 		private decimal kxd { get { return _paymentCash; } set { _paymentCash = value; } }
 		private decimal kxe { get { return _paymentCreditCard; } set { _paymentCreditCard = value; } }
 		private decimal kxf { get { return _remain; } set { _remain = value; } }
-		private string kxg { get { return _creditCardCorp; } set { _creditCardCorp = value; } }
 		private decimal kxh { get { return _pointUse; } set { _pointUse = value; } }
 		private decimal kxi { get { return _pointBalance; } set { _pointBalance = value; } }
 		private string kxj { get { return paybackWithdrawalConsultNo; } set { paybackWithdrawalConsultNo = value; } }
 		private decimal kxk { get { return paybackWithdrawalAmount; } set { paybackWithdrawalAmount = value; } }
 		private global::System.Collections.Generic.List<global::C1.C1Report.C1Report> kxl { get { return _reports; } set { _reports = value; } }
 		private bool kxm { get { return _isPrinting; } set { _isPrinting = value; } }
-		private global::System.Windows.Forms.Timer kxn { get { return _timerTooltip; } set { _timerTooltip = value; } }
 		private global::C1.Win.C1SuperTooltip.C1SuperTooltip kxo { get { return _superTooltipDiscount; } set { _superTooltipDiscount = value; } }
 		private global::C1.Win.C1SuperTooltip.C1SuperTooltip kxp { get { return _superTooltipInsPayment; } set { _superTooltipInsPayment = value; } }
 		private string kxq;
@@ -163,11 +139,9 @@ namespace EvviZo
 		private string kxu;
 		private string kxv { get { return _selfRegPrintInfo; } set { _selfRegPrintInfo = value; } }
 		private string kxw { get { return _multiSelfRegPrintInfo; } set { _multiSelfRegPrintInfo = value; } }
-		private global::System.Windows.Forms.Timer kxx { get { return _timerSelfRegister; } set { _timerSelfRegister = value; } }
 		private bool kxy { get { return _isSorted; } set { _isSorted = value; } }
 		private global::System.Collections.Generic.List<string[]> kxz { get { return _sortOrder; } set { _sortOrder = value; } }
 		private int kya;
 		private string kyb;
-		private global::System.Text.StringBuilder kyc { get { return _debugLog; } set { _debugLog = value; } }
 	}
 }

@@ -64,7 +64,7 @@ namespace EvviZo
         {
             TextBox InputBox = (TextBox)sender;
             kvd = false;
-            if (ktn)
+            if (_isDiscountRate)
             {
                 int Rate = 0;
                 if (int.TryParse(InputBox.Text, out Rate) || InputBox.Text == "")
@@ -78,26 +78,26 @@ namespace EvviZo
                         Rate = 100;
                     }
 
-                    ksp = Rate;
-                    kso = checked((int)System.Math.Round(Convert.ToDouble(ksn * Rate) / 100d));
+                    _discountRate = Rate;
+                    _discountAmount = checked((int)System.Math.Round(Convert.ToDouble(_detailSubtotal * Rate) / 100d));
                 }
                 else
                 {
-                    ksp = ktm;
+                    _discountRate = ktm;
                 }
             }
             else if (IsNumeric(InputBox.Text))
             {
-                kso = ToInteger(InputBox.Text);
-                if (kso < 0)
+                _discountAmount = ToInteger(InputBox.Text);
+                if (_discountAmount < 0)
                 {
-                    kso = checked(kso * -1);
+                    _discountAmount = checked(_discountAmount * -1);
                 }
             }
             else
             {
                 MessageBox.Show(InputBox.Text + (string)g.kk.aboo(), (string)g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                kso = ktl;
+                _discountAmount = ktl;
             }
 
             UpdateBillAmount();
@@ -133,9 +133,9 @@ namespace EvviZo
             TextBox InputBox = (TextBox)sender;
             if (IsNumeric(InputBox.Text) || InputBox.Text == "")
             {
-                ksw = ToInteger(InputBox.Text);
+                _depositApplied = ToInteger(InputBox.Text);
                 int Limit = 0;
-                if (kuf.is_use)
+                if (_specIns.is_use)
                 {
                     Limit = ksu;
                 }
@@ -149,9 +149,9 @@ namespace EvviZo
                     Limit = ksv;
                 }
 
-                if (ksw > Limit)
+                if (_depositApplied > Limit)
                 {
-                    ksw = Limit;
+                    _depositApplied = Limit;
                 }
 
                 UpdateBillAmount();
@@ -164,19 +164,19 @@ namespace EvviZo
             TextBox InputBox = (TextBox)sender;
             if (IsNumeric(InputBox.Text))
             {
-                ktb = ToInteger(InputBox.Text);
+                _cashPayment = ToInteger(InputBox.Text);
             }
             else if (InputBox.Text == "")
             {
-                ktb = 0;
+                _cashPayment = 0;
             }
             else
             {
                 MessageBox.Show(InputBox.Text + (string)g.kk.aboo(), (string)g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                ktb = ktq;
+                _cashPayment = ktq;
             }
 
-            InputBox.Text = ktb.ToString((string)g.kk.yie());
+            InputBox.Text = _cashPayment.ToString((string)g.kk.yie());
             kuq = false;
         }
 
@@ -190,7 +190,7 @@ namespace EvviZo
             TextBox InputBox = (TextBox)sender;
             if (InputBox.Text == "" || IsNumeric(InputBox.Text))
             {
-                ktb = ToInteger(InputBox.Text);
+                _cashPayment = ToInteger(InputBox.Text);
                 UpdateBillAmount();
                 ShowPaymentAmounts();
             }
@@ -211,15 +211,15 @@ namespace EvviZo
                 e.Handled = true;
                 string NewText = InputBox.Text.Substring(0, InputBox.SelectionStart) + e.KeyChar.ToString() + InputBox.Text.Substring(checked(InputBox.SelectionStart + InputBox.SelectionLength));
                 decimal NewValue = ToInteger(NewText);
-                if (kta < 0 && NewValue < kta)
+                if (_billAmount < 0 && NewValue < _billAmount)
                 {
-                    InputBox.Text = Conversions.ToString(kta);
+                    InputBox.Text = Conversions.ToString(_billAmount);
                     InputBox.SelectionStart = InputBox.Text.Length;
                 }
                 else
                 {
-                    ktb = Convert.ToInt32(NewValue);
-                    InputBox.Text = ktb.ToString((string)g.kk.yfx());
+                    _cashPayment = Convert.ToInt32(NewValue);
+                    InputBox.Text = _cashPayment.ToString((string)g.kk.yfx());
                     InputBox.SelectionStart = InputBox.Text.Length;
                 }
             }
@@ -228,14 +228,14 @@ namespace EvviZo
         private void FirstPayTextBox_FillRemainder(object sender, EventArgs e)
         {
             TextBox InputBox = (TextBox)sender;
-            decimal Remainder = checked(kta - ktc);
+            decimal Remainder = checked(_billAmount - _cardPayment);
             if (Remainder < 0m)
             {
                 Remainder = 0m;
             }
 
-            ktb = Convert.ToInt32(Remainder);
-            InputBox.Text = ktb.ToString((string)g.kk.yfx());
+            _cashPayment = Convert.ToInt32(Remainder);
+            InputBox.Text = _cashPayment.ToString((string)g.kk.yfx());
         }
 
         private void SecondPayTextBox_Leave(object sender, EventArgs e)
@@ -243,19 +243,19 @@ namespace EvviZo
             TextBox InputBox = (TextBox)sender;
             if (IsNumeric(InputBox.Text))
             {
-                ktc = ToInteger(InputBox.Text);
+                _cardPayment = ToInteger(InputBox.Text);
             }
             else if (InputBox.Text == "")
             {
-                ktc = 0;
+                _cardPayment = 0;
             }
             else
             {
                 MessageBox.Show(InputBox.Text + (string)g.kk.aboo(), (string)g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                ktc = ktr;
+                _cardPayment = ktr;
             }
 
-            InputBox.Text = ktc.ToString((string)g.kk.yie());
+            InputBox.Text = _cardPayment.ToString((string)g.kk.yie());
             kuq = false;
         }
 
@@ -269,7 +269,7 @@ namespace EvviZo
             TextBox InputBox = (TextBox)sender;
             if (IsNumeric(InputBox.Text) || InputBox.Text == "")
             {
-                ktc = ToInteger(InputBox.Text);
+                _cardPayment = ToInteger(InputBox.Text);
                 UpdateBillAmount();
                 ShowPaymentAmounts();
             }
@@ -290,15 +290,15 @@ namespace EvviZo
                 e.Handled = true;
                 string NewText = InputBox.Text.Substring(0, InputBox.SelectionStart) + e.KeyChar.ToString() + InputBox.Text.Substring(checked(InputBox.SelectionStart + InputBox.SelectionLength));
                 decimal NewValue = ToInteger(NewText);
-                if (kta < 0 && NewValue < kta)
+                if (_billAmount < 0 && NewValue < _billAmount)
                 {
-                    InputBox.Text = Conversions.ToString(kta);
+                    InputBox.Text = Conversions.ToString(_billAmount);
                     InputBox.SelectionStart = InputBox.Text.Length;
                 }
                 else
                 {
-                    ktc = Convert.ToInt32(NewValue);
-                    InputBox.Text = ktc.ToString((string)g.kk.yfx());
+                    _cardPayment = Convert.ToInt32(NewValue);
+                    InputBox.Text = _cardPayment.ToString((string)g.kk.yfx());
                     InputBox.SelectionStart = InputBox.Text.Length;
                 }
             }
@@ -307,14 +307,14 @@ namespace EvviZo
         private void SecondPayTextBox_FillRemainder(object sender, EventArgs e)
         {
             TextBox InputBox = (TextBox)sender;
-            decimal Remainder = checked(kta - ktb);
+            decimal Remainder = checked(_billAmount - _cashPayment);
             if (Remainder < 0m)
             {
                 Remainder = 0m;
             }
 
-            ktc = Convert.ToInt32(Remainder);
-            InputBox.Text = ktc.ToString((string)g.kk.yfx());
+            _cardPayment = Convert.ToInt32(Remainder);
+            InputBox.Text = _cardPayment.ToString((string)g.kk.yfx());
         }
 
         private void InitToolTips()
@@ -715,7 +715,7 @@ namespace EvviZo
             // ''割引の計算はしない。税込み請求に合わせる文言を修正　@2017/9/16
             fields[(string)g.kk.almr()].Visible = false;
             fields[(string)g.kk.alms()].Visible = false;
-            if (kso == 0)
+            if (_discountAmount == 0)
             {
                 fields[(string)g.kk.almt()].Visible = false;
                 fields[(string)g.kk.almu()].Visible = false;
@@ -725,7 +725,7 @@ namespace EvviZo
                 fields[(string)g.kk.almx()].Value = g.kk.alna();
                 fields[(string)g.kk.almy()].Visible = true;
                 fields[(string)g.kk.almy()].ForeColor = Color.Black;
-                fields[(string)g.kk.almy()].Value = ksn.ToString((string)g.kk.yie());
+                fields[(string)g.kk.almy()].Value = _detailSubtotal.ToString((string)g.kk.yie());
             }
             else
             {
@@ -733,18 +733,18 @@ namespace EvviZo
                 fields[(string)g.kk.almt()].Value = g.kk.alna();
                 fields[(string)g.kk.almu()].Visible = true;
                 fields[(string)g.kk.almu()].ForeColor = Color.Black;
-                fields[(string)g.kk.almu()].Value = ksn.ToString((string)g.kk.yie());
+                fields[(string)g.kk.almu()].Value = _detailSubtotal.ToString((string)g.kk.yie());
                 fields[(string)g.kk.almv()].Visible = true;
                 fields[(string)g.kk.almv()].Value = g.kk.yjk();
                 fields[(string)g.kk.almw()].Visible = true;
                 fields[(string)g.kk.almw()].ForeColor = CLR_Sansyou;
-                fields[(string)g.kk.almw()].Value = (string)g.kk.yif() + kso.ToString((string)g.kk.yie());
+                fields[(string)g.kk.almw()].Value = (string)g.kk.yif() + _discountAmount.ToString((string)g.kk.yie());
 
                 fields[(string)g.kk.almx()].Visible = true;
                 fields[(string)g.kk.almx()].Value = g.kk.yjo();
                 fields[(string)g.kk.almy()].Visible = true;
                 fields[(string)g.kk.almy()].ForeColor = Color.Black;
-                fields[(string)g.kk.almy()].Value = (decimal.Subtract(ksn, new decimal(kso))).ToString((string)g.kk.yie());
+                fields[(string)g.kk.almy()].Value = (decimal.Subtract(_detailSubtotal, new decimal(_discountAmount))).ToString((string)g.kk.yie());
             }
 
             fields[(string)g.kk.almz()].Visible = true;

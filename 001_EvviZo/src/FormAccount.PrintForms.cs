@@ -19,7 +19,7 @@ namespace EvviZo
                     DateTime date_ = Conversions.ToDate(txb_.Text);
                     // A valid date is rewritten in the standard format. An invalid date shows a
                     // message with today's date in two formats as examples, then restores the text
-                    // kept in kwc on entry.
+                    // kept in _textBeforeEdit on entry.
                     tempVar.Text = date_.ToString((string)g.kk.ydn());
                 }
                 else
@@ -35,14 +35,14 @@ namespace EvviZo
                     dialog.ShowDialog(this);
                     txb_.Focus();
                     // Focus is set before the text is restored, so the user stays on the field.
-                    txb_.Text = kwc;
+                    txb_.Text = _textBeforeEdit;
                 }
             }
         }
 
         private void cbbx_attending_SelectedIndexChanged(object sender, System.EventArgs e)
         {
-            kuf.attending = GetAttendingName();
+            _specIns.attending = GetAttendingName();
         }
         private void qW(object sender, System.EventArgs e)
         {
@@ -63,25 +63,25 @@ namespace EvviZo
 
         private void __n4e07408562bedb8b60ce05c1(int counts)
         {
-            kuf.is_use = false;
-            kuf.approval_no = "";
-            kuf.approval_dtime = "";
-            kuf.web_result = false;
-            kuf.coverage_rate = 0;
-            kuf.outpatient_date = "";
-            kuf.inpatient_date = "";
-            kuf.discharge_date = "";
-            kuf.op_date = "";
-            kuf.outpatient_count = 0;
-            kuf.inpatient_count = 0;
-            kuf.op_count = 0;
-            kuf.exempt = "";
-            kuf.coverage_rate_fromweb = 0;
-            kuf.method = "";
-            kuf.msg1 = "";
-            kuf.msg2 = "";
-            kuf.msg3 = "";
-            kuf.anicom_recept_id = "";
+            _specIns.is_use = false;
+            _specIns.approval_no = "";
+            _specIns.approval_dtime = "";
+            _specIns.web_result = false;
+            _specIns.coverage_rate = 0;
+            _specIns.outpatient_date = "";
+            _specIns.inpatient_date = "";
+            _specIns.discharge_date = "";
+            _specIns.op_date = "";
+            _specIns.outpatient_count = 0;
+            _specIns.inpatient_count = 0;
+            _specIns.op_count = 0;
+            _specIns.exempt = "";
+            _specIns.coverage_rate_fromweb = 0;
+            _specIns.method = "";
+            _specIns.msg1 = "";
+            _specIns.msg2 = "";
+            _specIns.msg3 = "";
+            _specIns.anicom_recept_id = "";
             // All insurance fields are reset to defaults before the screen is refreshed, so values
             // from the previous claim do not carry over.
             ShowSpecInsurance();
@@ -252,7 +252,7 @@ namespace EvviZo
         private void tbx_account_date_Enter(object sender, System.EventArgs e)
         {
             var textbox_ = (TextBox)sender;
-            kwc = textbox_.Text;
+            _textBeforeEdit = textbox_.Text;
         }
         private void kyf(object sender, System.Windows.Forms.MouseEventArgs e)
         {
@@ -272,10 +272,10 @@ namespace EvviZo
             {
                 DialogDefault dialog = new DialogDefault(strErrMsg_, (string)g.kk.yxp(), MessageBoxButtons.OK, System.Drawing.SystemIcons.Exclamation);
                 dialog.ShowDialog(this);
-                textBox2_.Text = kwc;
-                // kwc is cleared after the restore, so a later failure cannot bring back an older
+                textBox2_.Text = _textBeforeEdit;
+                // _textBeforeEdit is cleared after the restore, so a later failure cannot bring back an older
                 // value.
-                kwc = "";
+                _textBeforeEdit = "";
                 textBox2_.Focus();
             }
         }
@@ -291,7 +291,7 @@ namespace EvviZo
         private void tbx_bill_limitdate_Enter(object sender, System.EventArgs e)
         {
             var tmxb = (TextBox)sender;
-            kwc = tmxb.Text;
+            _textBeforeEdit = tmxb.Text;
         }
         private void p(object sender, System.Windows.Forms.MouseEventArgs e)
         {
@@ -374,7 +374,7 @@ namespace EvviZo
         private void tbx_bill_date_Enter(object sender, System.EventArgs e)
         {
             var textbox_ = (TextBox)sender;
-            kwc = textbox_.Text;
+            _textBeforeEdit = textbox_.Text;
         }
         private void Z(object sender, System.Windows.Forms.MouseEventArgs e)
         {
@@ -390,14 +390,14 @@ namespace EvviZo
                 var tempVar = textBox5_;
                 DateTime date_ = Conversions.ToDate(textBox5_.Text);
                 tempVar.Text = date_.ToString((string)g.kk.ydn());
-                kwc = "";
+                _textBeforeEdit = "";
             }
             else
             {
                 DialogDefault dialog = new DialogDefault(strErrMsg_, (string)g.kk.yxp(), MessageBoxButtons.OK, System.Drawing.SystemIcons.Exclamation);
                 dialog.ShowDialog(this);
-                textBox5_.Text = kwc;
-                kwc = "";
+                textBox5_.Text = _textBeforeEdit;
+                _textBeforeEdit = "";
                 textBox5_.Focus();
             }
         }
@@ -640,10 +640,10 @@ namespace EvviZo
                 var _depositLine = ((string)g.kk.arpr()).PadRight(20 - _deposit.Length) + _deposit;
                 _view = _receivedLine + _depositLine;
             }
-            else if (kta > 0 && kta == ktc)
+            else if (_billAmount > 0 && _billAmount == _cardPayment)
             {
 
-                var _after_fee = ktc.ToString((string)g.kk.yie());
+                var _after_fee = _cardPayment.ToString((string)g.kk.yie());
                 var _fee = "";
 
                 if (global::w.ClinicSettings.xkq())
@@ -657,18 +657,18 @@ namespace EvviZo
 
                 _view = _fee.PadRight(40);
             }
-            else if (ksw > 0)
+            else if (_depositApplied > 0)
             {
 
                 // The absolute value is shown, and the sign only chooses the label: negative
                 // amounts use the arpt label.
-                var _random = Math.Abs(kta);
+                var _random = Math.Abs(_billAmount);
                 var _before_random = _random.ToString((string)g.kk.yie());
                 var _foorcc = ksx.ToString((string)g.kk.yie());
 
                 string _firstLine;
 
-                if (kta < Decimal.Zero)
+                if (_billAmount < Decimal.Zero)
                 {
                     _firstLine = ((string)g.kk.arpt()).PadRight(20 - _before_random.Length) + _before_random;
                 }
@@ -687,19 +687,19 @@ namespace EvviZo
                 string _changed = "";
 
                 //返金
-                if ((ktd > kta))
+                if ((ktd > _billAmount))
                 {
-                    var _diff = (ktd - kta).ToString((string)g.kk.yie());
+                    var _diff = (ktd - _billAmount).ToString((string)g.kk.yie());
                     _fund = ((string)g.kk.arvx()).PadRight(20 - _diff.Length) + _diff;
                     _view = _fund.PadRight(40);
                 }
                 else
                 {
                     // With no number given, the amount and ktd are shown. Otherwise, ToInteger(uyi5_) is
-                    // called twice and the difference from kta is shown on the second line.
+                    // called twice and the difference from _billAmount is shown on the second line.
                     if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(uyi5_, "", false) == 0)
                     {
-                        var _current = kta.ToString((string)g.kk.yie());
+                        var _current = _billAmount.ToString((string)g.kk.yie());
                         var _got = ktd.ToString((string)g.kk.yie());
                         _fund = ((string)g.kk.arpv()).PadRight(20 - _current.Length) + _current;
                         _changed = ((string)g.kk.arpq()).PadRight(20 - _got.Length) + _got;
@@ -707,7 +707,7 @@ namespace EvviZo
                     else
                     {
                         var _origin = ToInteger(uyi5_).ToString((string)g.kk.yie());
-                        var _amount = (ToInteger(uyi5_) - kta).ToString((string)g.kk.yie());
+                        var _amount = (ToInteger(uyi5_) - _billAmount).ToString((string)g.kk.yie());
                         _fund = ((string)g.kk.arpw()).PadRight(20 - _origin.Length) + _origin;
                         _changed = ((string)g.kk.arpx()).PadRight(20 - _amount.Length) + _amount;
                     }

@@ -492,7 +492,7 @@ namespace EvviZo
                     if (mouseRow >= c1FlexGrid.Rows.Fixed && mouseCol == c1FlexGrid.Cols.IndexOf((string)kk.yxn()))
                     {
                         string text = Conversions.ToString(c1FlexGrid[mouseRow, c1FlexGrid.Cols.IndexOf((string)kk.ypt())]);
-                        DataRow[] array = ksl.Select((string)kk.yyw() + text);
+                        DataRow[] array = _ryokinTable.Select((string)kk.yyw() + text);
                         if (array.Length > 0)
                         {
                             string text2 = Conversions.ToString(array[0][(string)kk.zak()]);
@@ -676,14 +676,14 @@ namespace EvviZo
 
         private void StartTickTimer()
         {
-            if (kxx == null)
+            if (_tickTimer == null)
             {
-                kxx = new Timer();
-                kxx.Interval = 30;
-                kxx.Tag = 0;
-                kxx.Tick += TickTimer_Tick;
+                _tickTimer = new Timer();
+                _tickTimer.Interval = 30;
+                _tickTimer.Tag = 0;
+                _tickTimer.Tick += TickTimer_Tick;
             }
-            kxx.Start();
+            _tickTimer.Start();
         }
 
         private bool CheckSetting(int number, string value)

@@ -556,12 +556,12 @@ namespace EvviZo
                 decimal ins_upper_limit = new decimal(GetInsuranceShare());
 
                 decimal ins_upper_limit_byday_2 = 0;
-                if (kuf.method == cls_Ins.const_InsMethod_guideline_Rule && kuf.inpatient_count <= 1 && IsNumeric(kuf.msg3))
+                if (_specIns.method == cls_Ins.const_InsMethod_guideline_Rule && _specIns.inpatient_count <= 1 && IsNumeric(_specIns.msg3))
                 {
-                    ins_upper_limit_byday_2 = Conversions.ToDecimal(kuf.msg3);
+                    ins_upper_limit_byday_2 = Conversions.ToDecimal(_specIns.msg3);
                 }
 
-                string type_warimodoshi = kuf.ins_plancode;
+                string type_warimodoshi = _specIns.ins_plancode;
                 // Only the first character of the plan code selects the rule. An empty plan code
                 // throws here, and the catch turns that into a warning.
                 var type_warimodoshistr = type_warimodoshi.Substring(0, 1);
@@ -571,7 +571,7 @@ namespace EvviZo
                     case var rule when rule == cls_Ins.const_BenefitBasedRule_NYUUIN || rule == cls_Ins.const_BenefitBasedRule_SYUUIN:
                         // The daily payment maximum is looked up only for the two benefit-based
                         // rules. Every other plan gets 0.
-                        ins_payment_max_byday = cls_Glb.GetInsPaymentMaxByDay(kuf.ins_plancode, kth, kti, ktj);
+                        ins_payment_max_byday = cls_Glb.GetInsPaymentMaxByDay(_specIns.ins_plancode, kth, kti, ktj);
                         break;
 
                     default:
@@ -579,7 +579,7 @@ namespace EvviZo
                         break;
                 }
 
-                var f = new DialogInsCalcResult(type_warimodoshistr, ktg, ksn, kso, ins_upper_limit, ins_upper_limit_byday_2, ins_payment_max_byday);
+                var f = new DialogInsCalcResult(type_warimodoshistr, _coverageRate, _detailSubtotal, _discountAmount, ins_upper_limit, ins_upper_limit_byday_2, ins_payment_max_byday);
                 f.ShowDialog(this);
             }
             catch (Exception ex)
@@ -809,15 +809,15 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// Collects transfer text in kyc, creating the buffer on first use.
+        /// Collects transfer text in _debugLog, creating the buffer on first use.
         /// </summary>
         private void AppendLog(string jfurikome_str)
         {
-            if (kyc == null)
+            if (_debugLog == null)
             {
-                kyc = new StringBuilder();
+                _debugLog = new StringBuilder();
             }
-            kyc.Append(jfurikome_str);
+            _debugLog.Append(jfurikome_str);
         }
 
         /// <summary>
@@ -826,10 +826,10 @@ namespace EvviZo
         /// </summary>
         private void FlushLog()
         {
-            if (kyc != null)
+            if (_debugLog != null)
             {
-                WriteLog(kyc.ToString());
-                kyc = null;
+                WriteLog(_debugLog.ToString());
+                _debugLog = null;
             }
         }
 
@@ -903,7 +903,7 @@ namespace EvviZo
 
             internal static FormCalendar υ(object form)
             {
-                FormCalendar calendar = ((FormAccount)form).ksh;
+                FormCalendar calendar = ((FormAccount)form)._frm_calendar;
                 return calendar;
             }
 
@@ -916,20 +916,20 @@ namespace EvviZo
             {
                 FormAccount owner = (FormAccount)form;
                 FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_calendar_close);
-                if (owner.ksh != null)
+                if (owner._frm_calendar != null)
                 {
-                    owner.ksh.FormClosed -= handler;
+                    owner._frm_calendar.FormClosed -= handler;
                 }
-                owner.ksh = value;
-                if (owner.ksh != null)
+                owner._frm_calendar = value;
+                if (owner._frm_calendar != null)
                 {
-                    owner.ksh.FormClosed += handler;
+                    owner._frm_calendar.FormClosed += handler;
                 }
             }
 
             internal static FormPrintSettingSpecSheet bbym(object form)
             {
-                FormPrintSettingSpecSheet settingForm = ((FormAccount)form).ksi;
+                FormPrintSettingSpecSheet settingForm = ((FormAccount)form)._frm_printsetting_specsheet;
                 return settingForm;
             }
 
@@ -940,14 +940,14 @@ namespace EvviZo
             {
                 FormAccount owner = (FormAccount)form;
                 FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_printsetting_specsheet_FormClosed);
-                if (owner.ksi != null)
+                if (owner._frm_printsetting_specsheet != null)
                 {
-                    owner.ksi.FormClosed -= handler;
+                    owner._frm_printsetting_specsheet.FormClosed -= handler;
                 }
-                owner.ksi = value;
-                if (owner.ksi != null)
+                owner._frm_printsetting_specsheet = value;
+                if (owner._frm_printsetting_specsheet != null)
                 {
-                    owner.ksi.FormClosed += handler;
+                    owner._frm_printsetting_specsheet.FormClosed += handler;
                 }
             }
         }

@@ -25,7 +25,7 @@ namespace EvviZo
 			fields[(string)global::g.kk.almy()].Visible = false;
 			fields[(string)global::g.kk.alnb()].Visible = false;
 			fields[(string)global::g.kk.alne()].Visible = false;
-			if (kso == 0)
+			if (_discountAmount == 0)
 			{
 				fields[(string)global::g.kk.almn()].Visible = false;
 				fields[(string)global::g.kk.almo()].Visible = false;
@@ -33,7 +33,7 @@ namespace EvviZo
 			else
 			{
 				fields[(string)global::g.kk.almn()].Value = global::g.kk.yjk();
-				fields[(string)global::g.kk.almo()].Value = global::g.kk.yif() + kso.ToString((string)global::g.kk.yie());
+				fields[(string)global::g.kk.almo()].Value = global::g.kk.yif() + _discountAmount.ToString((string)global::g.kk.yie());
 			}
 			fields[(string)global::g.kk.almo()].ForeColor = highlightColor;
 			fields[(string)global::g.kk.almr()].Value = ksq.ToString((string)global::g.kk.yie());
@@ -62,7 +62,7 @@ namespace EvviZo
 			fields[(string)global::g.kk.alms()].Visible = false;
 			fields[(string)global::g.kk.almt()].Visible = false;
 			fields[(string)global::g.kk.almu()].Visible = false;
-			if (kso == 0)
+			if (_discountAmount == 0)
 			{
 				fields[(string)global::g.kk.almv()].Visible = false;
 				fields[(string)global::g.kk.almw()].Visible = false;
@@ -72,7 +72,7 @@ namespace EvviZo
 				fields[(string)global::g.kk.almz()].Value = global::g.kk.alna();
 				fields[(string)global::g.kk.alnb()].Visible = true;
 				fields[(string)global::g.kk.alnb()].ForeColor = System.Drawing.Color.Black;
-				fields[(string)global::g.kk.alnb()].Value = ksn.ToString((string)global::g.kk.yie());
+				fields[(string)global::g.kk.alnb()].Value = _detailSubtotal.ToString((string)global::g.kk.yie());
 			}
 			else
 			{
@@ -80,17 +80,17 @@ namespace EvviZo
 				fields[(string)global::g.kk.almv()].Value = global::g.kk.alna();
 				fields[(string)global::g.kk.almw()].Visible = true;
 				fields[(string)global::g.kk.almw()].ForeColor = System.Drawing.Color.Black;
-				fields[(string)global::g.kk.almw()].Value = ksn.ToString((string)global::g.kk.yie());
+				fields[(string)global::g.kk.almw()].Value = _detailSubtotal.ToString((string)global::g.kk.yie());
 				fields[(string)global::g.kk.almx()].Visible = true;
 				fields[(string)global::g.kk.almx()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almy()].Visible = true;
 				fields[(string)global::g.kk.almy()].ForeColor = highlightColor;
-				fields[(string)global::g.kk.almy()].Value = global::g.kk.yif() + kso.ToString((string)global::g.kk.yie());
+				fields[(string)global::g.kk.almy()].Value = global::g.kk.yif() + _discountAmount.ToString((string)global::g.kk.yie());
 				fields[(string)global::g.kk.almz()].Visible = true;
 				fields[(string)global::g.kk.almz()].Value = global::g.kk.yjo();
 				fields[(string)global::g.kk.alnb()].Visible = true;
 				fields[(string)global::g.kk.alnb()].ForeColor = System.Drawing.Color.Black;
-				fields[(string)global::g.kk.alnb()].Value = decimal.Subtract(ksn, new decimal(kso)).ToString((string)global::g.kk.yie());
+				fields[(string)global::g.kk.alnb()].Value = decimal.Subtract(_detailSubtotal, new decimal(_discountAmount)).ToString((string)global::g.kk.yie());
 			}
 			fields[(string)global::g.kk.alnc()].Visible = true;
 			fields[(string)global::g.kk.alnc()].Value = global::g.kk.alnd();
@@ -286,9 +286,9 @@ namespace EvviZo
 			string planPrefix;
 			if(global::w.ClinicSettings.GetTaxType() == global::w.ClinicSettings.TaxType.OutTax)
 			{
-				if(kuf.ins_plancode != null && kuf.ins_plancode.Length > 1)
+				if(_specIns.ins_plancode != null && _specIns.ins_plancode.Length > 1)
 				{
-					planPrefix = kuf.ins_plancode.Substring(0, 1);
+					planPrefix = _specIns.ins_plancode.Substring(0, 1);
 					if(Operators.CompareString(planPrefix, (string)global::g.kk.yhg(), false) == 0 || Operators.CompareString(planPrefix, (string)global::g.kk.yhh(), false) == 0)
 					{
 						sum = Conversion.Fix(decimal.Multiply(sum, decimal.Add(1m, global::w.ClinicSettings.GetTaxRate())));
@@ -414,7 +414,7 @@ namespace EvviZo
 		}
 		internal void SetSpecInsurance(global::w.ac.DataSet_SpecIns specInsurance)
 		{
-			kuf = specInsurance;
+			_specIns = specInsurance;
 			ShowSpecInsurance();
 		}
 		internal void UpdateSpecAmount(int specId, decimal amount)
@@ -489,7 +489,7 @@ namespace EvviZo
 		private bool ContainsExemptCode()
 		{
 			string[] codes;
-			codes = kuf.exempt.Split(',');
+			codes = _specIns.exempt.Split(',');
 			int startIndex = 0;
 			var lastIndex = codes.Length - 1;
 			int index = startIndex;
@@ -544,7 +544,7 @@ namespace EvviZo
 		}
 		private void DateTextBox_Enter(object sender, System.EventArgs e)
 		{
-			kwc = ((System.Windows.Forms.TextBox) sender).Text;
+			_textBeforeEdit = ((System.Windows.Forms.TextBox) sender).Text;
 		}
 		private void DateTextBox_Validated(object sender, System.EventArgs e)
 		{
@@ -555,14 +555,14 @@ namespace EvviZo
 				System.Windows.Forms.TextBox target = dateBox;
 				System.DateTime date = Conversions.ToDate(dateBox.Text);
 				target.Text = date.ToString((string)global::g.kk.ydn());
-				kwc = "";
+				_textBeforeEdit = "";
 			}
 			else
 			{
 				var dialog = new DialogDefault(errorMessage, (string)global::g.kk.yxp(), System.Windows.Forms.MessageBoxButtons.OK, System.Drawing.SystemIcons.Exclamation);
 				dialog.ShowDialog(this);
-				dateBox.Text = kwc;
-				kwc = "";
+				dateBox.Text = _textBeforeEdit;
+				_textBeforeEdit = "";
 				dateBox.Focus();
 			}
 		}
@@ -576,7 +576,7 @@ namespace EvviZo
 		}
 		private void DateTextBox2_Enter(object sender, System.EventArgs e)
 		{
-			kwc = ((System.Windows.Forms.TextBox) sender).Text;
+			_textBeforeEdit = ((System.Windows.Forms.TextBox) sender).Text;
 		}
 
 	}

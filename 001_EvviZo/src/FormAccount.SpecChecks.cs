@@ -489,7 +489,7 @@ namespace EvviZo
 
 		private void tbx_multi_account_date_Enter(object sender, EventArgs e)
 		{
-			kxg = ((TextBox) sender).Text;
+			_multiAccountDateBeforeEdit = ((TextBox) sender).Text;
 		}
 
 
@@ -512,7 +512,7 @@ namespace EvviZo
 				DialogDefault dialog = new DialogDefault(ks.abmz() + DateAndTime.Today.ToString((string)ks.ydn()) + ks.abnb() + DateAndTime.Today.ToString((string)ks.abgt()) + ks.abnc(), (string)ks.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
 				dialog.ShowDialog(this);
 				tmp.Focus();
-				tmp.Text = kxg;
+				tmp.Text = _multiAccountDateBeforeEdit;
 			}
 		}
 
@@ -554,7 +554,7 @@ namespace EvviZo
 			bool r = false;
 
 			int num = 0;
-			foreach (w.SpecSheetData x in kwn)
+			foreach (w.SpecSheetData x in _specSheets)
 			{
 				if (x.sow == true && x.sor == decimal.Zero)
 				{

@@ -74,10 +74,10 @@ namespace EvviZo.Tests.Jobs
 				Press(screen, "_btn_multi_point");
 				Assert.Contains(closer.Seen, f => f is DialogPoint);
 			}
-			object spec = Reflect.Get(screen, "kuf");
+			object spec = Reflect.Get(screen, "_specIns");
 			Assert.Equal(100m, Reflect.Get(spec, "pt_service"));
 			Assert.Equal(30m, Reflect.Get(spec, "pt_use"));
-			Assert.Equal(-30, Reflect.Get(screen, "kta"));
+			Assert.Equal(-30, Reflect.Get(screen, "_billAmount"));
 		}
 
 		// Receipt (both its buttons), deposit receipt and bill: their print settings' 次へ leads to the print, whose report
@@ -196,11 +196,11 @@ namespace EvviZo.Tests.Jobs
 		public void DiscountBySpecIsTheSheetsOwn()
 		{
 			FormAccount screen = Open().childFormAccount;
-			bool accountMethod = (bool)Reflect.Get(screen, "ktn");
+			bool accountMethod = (bool)Reflect.Get(screen, "_isDiscountRate");
 			TextBox box = (TextBox)Reflect.Get(screen, "_tbx_discount_by_spec");
 			box.Text = "300";
 			Reflect.Call(box, "OnValidating", new CancelEventArgs());
-			Assert.Equal(300m, Reflect.Get(Reflect.Get(screen, "kuf"), "discount"));
+			Assert.Equal(300m, Reflect.Get(Reflect.Get(screen, "_specIns"), "discount"));
 			Press(screen, "_btn_change_discount_by_spec");
 			using (ModalCloser closer = new ModalCloser())
 			{
@@ -210,9 +210,9 @@ namespace EvviZo.Tests.Jobs
 			}
 			// The rate's mark is hidden text, which the box does not show.
 			Assert.Equal("100", box.Text);
-			Assert.Equal(global::g.kk.yzd(), Reflect.Get(Reflect.Get(screen, "kuf"), "discount_type"));
-			Assert.Equal(accountMethod, Reflect.Get(screen, "ktn"));
-			((System.Collections.Generic.List<FormAccount.AccountDataSet>)Reflect.Get(screen, "kui")).AddRange(new FormAccount.AccountDataSet[2]);
+			Assert.Equal(global::g.kk.yzd(), Reflect.Get(Reflect.Get(screen, "_specIns"), "discount_type"));
+			Assert.Equal(accountMethod, Reflect.Get(screen, "_isDiscountRate"));
+			((System.Collections.Generic.List<FormAccount.AccountDataSet>)Reflect.Get(screen, "_accountDataList")).AddRange(new FormAccount.AccountDataSet[2]);
 			ComboBox sheet = (ComboBox)Reflect.Get(screen, "_cbbx_specselect_edit_disp");
 			sheet.Items.AddRange(new object[] { "1", "2" });
 			sheet.SelectedIndex = 1;
@@ -226,12 +226,12 @@ namespace EvviZo.Tests.Jobs
 		public void MultiCardCompanyCountsTheAmountsAgain()
 		{
 			FormAccount screen = Open().childFormAccount;
-			Reflect.Set(screen, "kul", true);
-			Reflect.Set(screen, "kta", -1);
+			Reflect.Set(screen, "_isMulti", true);
+			Reflect.Set(screen, "_billAmount", -1);
 			ComboBox corp = (ComboBox)Reflect.Get(screen, "_cbbx_multi_payment_creditcardcorp");
 			corp.Items.Add("VISA");
 			corp.SelectedIndex = 0;
-			Assert.Equal(Reflect.Call(screen, "GetOwnerShare"), Reflect.Get(screen, "kta"));
+			Assert.Equal(Reflect.Call(screen, "GetOwnerShare"), Reflect.Get(screen, "_billAmount"));
 		}
 
 		// The accounting's own dialogs answer through their buttons (created through their wrappers): the consult day moved
@@ -301,7 +301,7 @@ namespace EvviZo.Tests.Jobs
 			MouseEventArgs arrow = new MouseEventArgs(MouseButtons.Left, 1, category.Width - 5, 5, 0);
 			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Call(category, "OnMouseClick", arrow));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
-			Assert.Equal(2, Reflect.Get(screen, "kuy"));
+			Assert.Equal(2, Reflect.Get(screen, "_categoryIndex"));
 		}
 
 		// Insurance setting (the insurer of the plan code), a new sheet (its insurance data) and 未登録 (the stored pet
