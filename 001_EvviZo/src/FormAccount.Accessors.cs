@@ -13,7 +13,7 @@ namespace EvviZo
         /// Static accessors reach FormAccount's private fields through an untyped owner, so every
         /// method casts owner to FormAccount and fails if given any other type.
         /// </summary>
-        internal class Accessors
+        internal partial class Accessors
         {
 
             internal static FormPrintSettingReceipt GetFormPrintSettingReceipt(object owner)

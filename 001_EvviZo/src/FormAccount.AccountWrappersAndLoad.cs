@@ -915,15 +915,15 @@ namespace EvviZo
         {
             get
             {
-                // The calendar form reference is stored through Ф, not in a field declared in this
+                // The calendar form reference is stored through Accessors, not in a field declared in this
                 // file.
-                return FormAccount.Ф.υ((object)this);
+                return FormAccount.Accessors.GetFormCalendar((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetFormCalendar((object)this, value);
             }
         }
 
@@ -931,15 +931,15 @@ namespace EvviZo
         {
             get
             {
-                return FormAccount.Ф.bbym((object)this);
+                return FormAccount.Accessors.GetFormPrintSettingSpecSheet((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // The getter reads through bbym, but the setter writes through the overload of Ф.υ
-                // that takes the value's type.
-                FormAccount.Ф.υ((object)this, value);
+                // The getter reads through GetFormPrintSettingSpecSheet and the setter writes through
+                // SetFormPrintSettingSpecSheet.
+                FormAccount.Accessors.SetFormPrintSettingSpecSheet((object)this, value);
             }
         }
 
@@ -947,13 +947,13 @@ namespace EvviZo
         {
             get
             {
-                return FormAccount.Ф.bbyn((object)this);
+                return FormAccount.Accessors.GetFormPrintSettingReceipt((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetFormPrintSettingReceipt((object)this, value);
             }
         }
 
@@ -961,13 +961,13 @@ namespace EvviZo
         {
             get
             {
-                return FormAccount.Ф.bbyo((object)this);
+                return FormAccount.Accessors.GetFormPrintSettingBill((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetFormPrintSettingBill((object)this, value);
             }
         }
 
@@ -991,7 +991,7 @@ namespace EvviZo
             ksg = Color.FromArgb(0, 96, 0);
 
             // The four secondary forms start with no instance. Their property setters run here, so
-            // the backing storage behind Ф is set explicitly.
+            // the backing storage behind Accessors is set explicitly.
             frm_calendar = null;
             frm_printsetting_specsheet = null;
             frm_printsetting_receipt = null;
@@ -1260,13 +1260,13 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.AddFormHiding((object)this, value);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                FormAccount.Ф.bbyq((object)this, value);
+                FormAccount.Accessors.RemoveFormHiding((object)this, value);
             }
         }
 
@@ -1286,8 +1286,8 @@ namespace EvviZo
 
         public void RefreshSpecData(string karte_no)
         {
-            // The chart number is handed to Ф.υ. An empty string is passed through unchanged.
-            FormAccount.Ф.υ((object)this, karte_no);
+            // The chart number is handed to Accessors.SetPetId. An empty string is passed through unchanged.
+            FormAccount.Accessors.SetPetId((object)this, karte_no);
         }
 
         // 料金マスタの読み込み
@@ -1332,15 +1332,15 @@ namespace EvviZo
         {
             get
             {
-                // The drop-down reference is read through bbyp and written through Ф.υ. It holds
+                // The drop-down reference is read through GetDropDownItems and written through SetDropDownItems. It holds
                 // only the most recently created DropDownItems.
-                return FormAccount.Ф.bbyp((object)this);
+                return FormAccount.Accessors.GetDropDownItems((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetDropDownItems((object)this, value);
             }
         }
 

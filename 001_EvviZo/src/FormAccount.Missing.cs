@@ -328,7 +328,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.NoteToolTip_Popup");
 		}
 
-		// Ф.υ (spec sheet print setting FormClosed)
+		// Accessors.SetFormPrintSettingSpecSheet (spec sheet print setting FormClosed)
 		private void frm_printsetting_specsheet_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			frm_printsetting_specsheet.Dispose();
@@ -729,56 +729,11 @@ namespace EvviZo
 		private int mAccount_visitor_id;
 		private int mAccount_spec_id;
 
-		// The accessors of FormAccount.Accessors under the names the pieces call them by (frm_calendar, frm_item).
-		internal partial class Ф
+		// The print jobs behind FormAccount's ShowPrintForm_ methods.
+		internal partial class Accessors
 		{
-			internal static FormPrintSettingReceipt bbyn(object form)
-			{
-				return Accessors.GetFormPrintSettingReceipt(form);
-			}
-
-			internal static void υ(object form, FormPrintSettingReceipt value)
-			{
-				Accessors.SetFormPrintSettingReceipt(form, value);
-			}
-
-			internal static FormPrintSettingBill bbyo(object form)
-			{
-				return Accessors.GetFormPrintSettingBill(form);
-			}
-
-			internal static void υ(object form, FormPrintSettingBill value)
-			{
-				Accessors.SetFormPrintSettingBill(form, value);
-			}
-
-			internal static void υ(object form, FormHidingEventHandler value)
-			{
-				Accessors.AddFormHiding(form, value);
-			}
-
-			internal static void bbyq(object form, FormHidingEventHandler value)
-			{
-				Accessors.RemoveFormHiding(form, value);
-			}
-
-			internal static void υ(object form, string karte_no)
-			{
-				Accessors.SetPetId(form, karte_no);
-			}
-
-			internal static DropDownItems bbyp(object form)
-			{
-				return Accessors.GetDropDownItems(form);
-			}
-
-			internal static void υ(object form, DropDownItems value)
-			{
-				Accessors.SetDropDownItems(form, value);
-			}
-
 			// ShowPrintForm_Receipt_Deposit_Withdrawal: the receipt of the deposit, numbered (kyd).
-			internal static void bbyl(FormAccount form, bool is_copies)
+			internal static void ShowPrintForm_Receipt_Deposit_Withdrawal(FormAccount form, bool is_copies)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
 				dlg.gcw = DialogPrintSettingBillReceipt.PrintMode.Deposit;
@@ -786,13 +741,13 @@ namespace EvviZo
 			}
 
 			// ShowPrintForm_Bill
-			internal static void υ(FormAccount form, bool is_copies, bool is_feeburden)
+			internal static void ShowPrintForm_Bill(FormAccount form, bool is_copies, bool is_feeburden)
 			{
 				form.a(new DialogPrintSettingBillReceipt());
 			}
 
 			// ShowPrintForm_Receipt_Normal: the account's receipt under its sequential number.
-			internal static void υ(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
+			internal static void ShowPrintForm_Receipt_Normal(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
 				dlg.gcy = form.ToInteger(sequential_no);

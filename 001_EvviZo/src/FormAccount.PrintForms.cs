@@ -246,7 +246,7 @@ namespace EvviZo
 
         public void ShowPrintForm_Receipt_Deposit_Withdrawal(bool is_copies)
         {
-            FormAccount.Ф.bbyl(this, is_copies);
+            FormAccount.Accessors.ShowPrintForm_Receipt_Deposit_Withdrawal(this, is_copies);
         }
 
         private void tbx_account_date_Enter(object sender, System.EventArgs e)
@@ -368,7 +368,7 @@ namespace EvviZo
 
         public void ShowPrintForm_Bill(bool is_copies, bool is_feeburden)
         {
-            FormAccount.Ф.υ(this, is_copies, is_feeburden);
+            FormAccount.Accessors.ShowPrintForm_Bill(this, is_copies, is_feeburden);
         }
 
         private void tbx_bill_date_Enter(object sender, System.EventArgs e)
@@ -479,7 +479,7 @@ namespace EvviZo
 
         public void ShowPrintForm_Receipt_Normal(bool is_copies, string receipt_no, string sequential_no, string proviso)
         {
-            FormAccount.Ф.υ(this, is_copies, receipt_no, sequential_no, proviso);
+            FormAccount.Accessors.ShowPrintForm_Receipt_Normal(this, is_copies, receipt_no, sequential_no, proviso);
         }
         private bool W(int custid)
         {

@@ -895,13 +895,13 @@ namespace EvviZo
         {
         }
 
-        internal partial class Ф
+        internal partial class Accessors
         {
-            public Ф()
+            public Accessors()
             {
             }
 
-            internal static FormCalendar υ(object form)
+            internal static FormCalendar GetFormCalendar(object form)
             {
                 FormCalendar calendar = ((FormAccount)form)._frm_calendar;
                 return calendar;
@@ -912,7 +912,7 @@ namespace EvviZo
             /// because a newly created delegate for the same target and method compares equal, so
             /// the handler is never attached twice.
             /// </summary>
-            internal static void υ(object form, FormCalendar value)
+            internal static void SetFormCalendar(object form, FormCalendar value)
             {
                 FormAccount owner = (FormAccount)form;
                 FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_calendar_close);
@@ -927,7 +927,7 @@ namespace EvviZo
                 }
             }
 
-            internal static FormPrintSettingSpecSheet bbym(object form)
+            internal static FormPrintSettingSpecSheet GetFormPrintSettingSpecSheet(object form)
             {
                 FormPrintSettingSpecSheet settingForm = ((FormAccount)form)._frm_printsetting_specsheet;
                 return settingForm;
@@ -936,7 +936,7 @@ namespace EvviZo
             /// <summary>
             /// Same pattern for the print settings form, using handler frm_printsetting_specsheet_FormClosed.
             /// </summary>
-            internal static void υ(object form, FormPrintSettingSpecSheet value)
+            internal static void SetFormPrintSettingSpecSheet(object form, FormPrintSettingSpecSheet value)
             {
                 FormAccount owner = (FormAccount)form;
                 FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_printsetting_specsheet_FormClosed);
