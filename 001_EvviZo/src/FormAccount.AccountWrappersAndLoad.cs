@@ -1100,7 +1100,7 @@ namespace EvviZo
             kwd = false;
             kwe = new List<object[]>();
             kwf = false;
-            kwg = new Dictionary<int, string>();
+            _specTimeStamps = new Dictionary<int, string>();
             kwh = false;
             kwi = "";
             kwj = false;

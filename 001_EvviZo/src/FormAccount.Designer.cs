@@ -630,7 +630,7 @@ namespace EvviZo
 		private bool _isPrinted;
 		private global::System.Collections.Generic.List<object[]> _printItems;
 		private bool _isTaxIncluded;
-		private global::System.Collections.Generic.Dictionary<int, string> _creditCardCorps;
+		private global::System.Collections.Generic.Dictionary<int, string> _specTimeStamps;
 		private bool _isPointEnabled;
 		private string _pointText;
 		private bool _isUserFlag1;

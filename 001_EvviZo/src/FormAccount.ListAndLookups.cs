@@ -383,7 +383,7 @@ namespace EvviZo
 						_accountDataList[m] = accountDataSet2;
 					}
 				}
-				__n7902699be42c8a8e46fbbb45(dataTable);
+				StoreSpecTimeStamps(dataTable);
 			}
 			catch (Exception ex3)
 			{

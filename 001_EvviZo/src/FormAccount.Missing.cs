@@ -474,7 +474,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.G");
 		}
 
-		// SetSpecInsurance, __n4e07408562bedb8b60ce05c1: the spec's insurance data (_specIns) on the screen, and the amounts again.
+		// SetSpecInsurance, ResetSpecInsurance: the spec's insurance data (_specIns) on the screen, and the amounts again.
 		private void ShowSpecInsurance()
 		{
 			_lbl_ins_planname.Text = _specIns.ins_planname;
@@ -544,19 +544,19 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.wnb");
 		}
 
-		// __n4e07408562bedb8b60ce05c1
+		// ResetSpecInsurance
 		private void wmp()
 		{
 			throw new NotSupportedException("FormAccount.wmp");
 		}
 
-		// __n4e07408562bedb8b60ce05c1
+		// ResetSpecInsurance
 		private void wod()
 		{
 			throw new NotSupportedException("FormAccount.wod");
 		}
 
-		// __n4e07408562bedb8b60ce05c1
+		// ResetSpecInsurance
 		private void h(bool p0)
 		{
 			throw new NotSupportedException("FormAccount.h");
@@ -591,7 +591,7 @@ namespace EvviZo
 			grid.Sort(C1.Win.C1FlexGrid.SortFlags.Ascending, grid.Cols.IndexOf((string)global::g.kk.yiw()));
 		}
 
-		// __n4e07408562bedb8b60ce05c1
+		// ResetSpecInsurance
 		private void j(int p0)
 		{
 			throw new NotSupportedException("FormAccount.j");
@@ -648,7 +648,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.a");
 		}
 
-		// __n4e07408562bedb8b60ce05c1
+		// ResetSpecInsurance
 		private void a(string p0, bool p1)
 		{
 			throw new NotSupportedException("FormAccount.a");
@@ -679,7 +679,7 @@ namespace EvviZo
 			throw new NotSupportedException("FormAccount.J");
 		}
 
-		// CheckVisitor, CheckSpecTimeStamp (the sibling of __n7902699be42c8a8e46fbbb45(DataTable))
+		// CheckVisitor, CheckSpecTimeStamp (the sibling of StoreSpecTimeStamps(DataTable))
 		private void __n7902699be42c8a8e46fbbb45(bool p0)
 		{
 			throw new NotSupportedException("FormAccount.__n7902699be42c8a8e46fbbb45");

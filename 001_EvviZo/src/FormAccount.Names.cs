@@ -98,7 +98,6 @@ namespace EvviZo
 		private bool kwd { get { return _isPrinted; } set { _isPrinted = value; } }
 		private global::System.Collections.Generic.List<object[]> kwe { get { return _printItems; } set { _printItems = value; } }
 		private bool kwf { get { return _isTaxIncluded; } set { _isTaxIncluded = value; } }
-		private global::System.Collections.Generic.Dictionary<int, string> kwg { get { return _creditCardCorps; } set { _creditCardCorps = value; } }
 		private bool kwh { get { return _isPointEnabled; } set { _isPointEnabled = value; } }
 		private string kwi { get { return _pointText; } set { _pointText = value; } }
 		private bool kwj { get { return _isUserFlag1; } set { _isUserFlag1 = value; } }

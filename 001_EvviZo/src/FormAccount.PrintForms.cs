@@ -61,7 +61,7 @@ namespace EvviZo
             kwb = ((TextBox)sender).Text;
         }
 
-        private void __n4e07408562bedb8b60ce05c1(int counts)
+        private void ResetSpecInsurance(int counts)
         {
             _specIns.is_use = false;
             _specIns.approval_no = "";

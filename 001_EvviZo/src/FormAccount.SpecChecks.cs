@@ -67,16 +67,16 @@ namespace EvviZo
 
 		}
 		//????
-		private void __n7902699be42c8a8e46fbbb45(DataTable tableSub)
+		private void StoreSpecTimeStamps(DataTable tableSub)
 		{
-			kwg.Clear();
+			_specTimeStamps.Clear();
 			foreach (DataRow row in tableSub.Rows)
 			{
 				int serialnumber_detail = Conversions.ToInteger(row[(string)ks.yhl()]);
-				if (!(kwg.ContainsKey(serialnumber_detail)))
+				if (!(_specTimeStamps.ContainsKey(serialnumber_detail)))
 				{
 					string time_stamp = (Information.IsDBNull(row[(string)ks.yxx()]) == false) ? Conversions.ToString(row[(string)ks.yxx()]) : "";
-					kwg.Add(serialnumber_detail, time_stamp);
+					_specTimeStamps.Add(serialnumber_detail, time_stamp);
 				}
 			}
 		}
@@ -85,7 +85,7 @@ namespace EvviZo
 		{
 			bool result = true;
 			//????????
-			if (specNumber != -1 && kwg.ContainsKey(specNumber))
+			if (specNumber != -1 && _specTimeStamps.ContainsKey(specNumber))
 			{
 				//??????????
 				switch (global::w.EtcFunction.xet())
@@ -94,7 +94,7 @@ namespace EvviZo
 					case ac.ProductType.Premium:
 					case ac.ProductType.Core:
 						//???????
-						string original_time_stamp = kwg[specNumber];
+						string original_time_stamp = _specTimeStamps[specNumber];
 
 						//???????????
 						if (!global::w.EtcFunction.a(original_time_stamp, specNumber))
@@ -130,9 +130,9 @@ namespace EvviZo
 				foreach (DataRow subrow in tableSub.Rows)
 				{
 					int serialnumber = Conversions.ToInteger(subrow[(string)ks.yhl()]);
-					if (kwg.ContainsKey(serialnumber))
+					if (_specTimeStamps.ContainsKey(serialnumber))
 					{
-						string original_time_stamp = kwg[serialnumber];
+						string original_time_stamp = _specTimeStamps[serialnumber];
 						string this_time_stamp = Conversions.ToString(subrow[(string)ks.yxx()]);
 						//???????????
 						if (Operators.CompareString(original_time_stamp, this_time_stamp, false) != 0)
