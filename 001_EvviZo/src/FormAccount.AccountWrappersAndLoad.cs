@@ -16,13 +16,13 @@ namespace EvviZo
         {
             get
             {
-                return kpv;
+                return _lbl_multi_deposit_total;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpv = value;
+                _lbl_multi_deposit_total = value;
             }
         }
 
@@ -30,13 +30,13 @@ namespace EvviZo
         {
             get
             {
-                return kpw;
+                return _lbl_multi_deposit_remain;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpw = value;
+                _lbl_multi_deposit_remain = value;
             }
         }
 
@@ -44,13 +44,13 @@ namespace EvviZo
         {
             get
             {
-                return kpx;
+                return _Label76;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpx = value;
+                _Label76 = value;
             }
         }
 
@@ -58,13 +58,13 @@ namespace EvviZo
         {
             get
             {
-                return kpy;
+                return _Label77;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpy = value;
+                _Label77 = value;
             }
         }
 
@@ -72,13 +72,13 @@ namespace EvviZo
         {
             get
             {
-                return kpz;
+                return _Label79;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kpz = value;
+                _Label79 = value;
             }
         }
 
@@ -86,13 +86,13 @@ namespace EvviZo
         {
             get
             {
-                return kqa;
+                return _pnl_multi_unpaid;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqa = value;
+                _pnl_multi_unpaid = value;
             }
         }
 
@@ -100,13 +100,13 @@ namespace EvviZo
         {
             get
             {
-                return kqb;
+                return _Label81;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqb = value;
+                _Label81 = value;
             }
         }
 
@@ -114,25 +114,25 @@ namespace EvviZo
         {
             get
             {
-                return kqc;
+                return _cbx_multi_unpaid_notpay;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 // The handler is detached from the old control before the new one is stored.
-                // Replacing the control therefore never leaves Kg attached twice or still attached
+                // Replacing the control therefore never leaves cbx_multi_unpaid_notpay_CheckedChanged attached twice or still attached
                 // to a discarded checkbox.
-                EventHandler obj = Kg;
-                if (kqc != null)
+                EventHandler obj = cbx_multi_unpaid_notpay_CheckedChanged;
+                if (_cbx_multi_unpaid_notpay != null)
                 {
-                    kqc.CheckedChanged -= obj;
+                    _cbx_multi_unpaid_notpay.CheckedChanged -= obj;
                 }
 
-                kqc = value;
-                if (kqc != null)
+                _cbx_multi_unpaid_notpay = value;
+                if (_cbx_multi_unpaid_notpay != null)
                 {
-                    kqc.CheckedChanged += obj;
+                    _cbx_multi_unpaid_notpay.CheckedChanged += obj;
                 }
             }
         }
@@ -141,13 +141,13 @@ namespace EvviZo
         {
             get
             {
-                return kqd;
+                return _Label83;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqd = value;
+                _Label83 = value;
             }
         }
 
@@ -155,13 +155,13 @@ namespace EvviZo
         {
             get
             {
-                return kqe;
+                return _lbl_multi_unpaid_withdrawal;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqe = value;
+                _lbl_multi_unpaid_withdrawal = value;
             }
         }
 
@@ -169,13 +169,13 @@ namespace EvviZo
         {
             get
             {
-                return kqf;
+                return _pnl_multi_payment;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqf = value;
+                _pnl_multi_payment = value;
             }
         }
 
@@ -183,24 +183,24 @@ namespace EvviZo
         {
             get
             {
-                return kqg;
+                return _lbl_multi_payment;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 // TextChanged moves with the label when it is reassigned. Assigning null simply
-                // detaches Kv.
-                EventHandler obj = Kv;
-                if (kqg != null)
+                // detaches lbl_multi_payment_TextChanged.
+                EventHandler obj = lbl_multi_payment_TextChanged;
+                if (_lbl_multi_payment != null)
                 {
-                    kqg.TextChanged -= obj;
+                    _lbl_multi_payment.TextChanged -= obj;
                 }
 
-                kqg = value;
-                if (kqg != null)
+                _lbl_multi_payment = value;
+                if (_lbl_multi_payment != null)
                 {
-                    kqg.TextChanged += obj;
+                    _lbl_multi_payment.TextChanged += obj;
                 }
             }
         }
@@ -209,22 +209,22 @@ namespace EvviZo
         {
             get
             {
-                return kqh;
+                return _lbl_multi_open_paymentedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = Ka;
-                if (kqh != null)
+                EventHandler obj = lbl_multi_open_paymentedit_Click;
+                if (_lbl_multi_open_paymentedit != null)
                 {
-                    kqh.Click -= obj;
+                    _lbl_multi_open_paymentedit.Click -= obj;
                 }
 
-                kqh = value;
-                if (kqh != null)
+                _lbl_multi_open_paymentedit = value;
+                if (_lbl_multi_open_paymentedit != null)
                 {
-                    kqh.Click += obj;
+                    _lbl_multi_open_paymentedit.Click += obj;
                 }
             }
         }
@@ -233,13 +233,13 @@ namespace EvviZo
         {
             get
             {
-                return kqi;
+                return _lbl_multi_cap_payment;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqi = value;
+                _lbl_multi_cap_payment = value;
             }
         }
 
@@ -247,22 +247,22 @@ namespace EvviZo
         {
             get
             {
-                return kqj;
+                return _lbl_multi_payment_title;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = K8;
-                if (kqj != null)
+                EventHandler obj = lbl_multi_payment_title_TextChanged;
+                if (_lbl_multi_payment_title != null)
                 {
-                    kqj.TextChanged -= obj;
+                    _lbl_multi_payment_title.TextChanged -= obj;
                 }
 
-                kqj = value;
-                if (kqj != null)
+                _lbl_multi_payment_title = value;
+                if (_lbl_multi_payment_title != null)
                 {
-                    kqj.TextChanged += obj;
+                    _lbl_multi_payment_title.TextChanged += obj;
                 }
             }
         }
@@ -271,13 +271,13 @@ namespace EvviZo
         {
             get
             {
-                return kqk;
+                return _lbl_multi_payment_creditcardcorp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqk = value;
+                _lbl_multi_payment_creditcardcorp = value;
             }
         }
 
@@ -285,22 +285,22 @@ namespace EvviZo
         {
             get
             {
-                return kql;
+                return _btn_multi_next_prev;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = q4;
-                if (kql != null)
+                EventHandler obj = btn_multi_next_prev_Click;
+                if (_btn_multi_next_prev != null)
                 {
-                    kql.Click -= obj;
+                    _btn_multi_next_prev.Click -= obj;
                 }
 
-                kql = value;
-                if (kql != null)
+                _btn_multi_next_prev = value;
+                if (_btn_multi_next_prev != null)
                 {
-                    kql.Click += obj;
+                    _btn_multi_next_prev.Click += obj;
                 }
             }
         }
@@ -309,13 +309,13 @@ namespace EvviZo
         {
             get
             {
-                return kqm;
+                return _pnl_multi_spec_list;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqm = value;
+                _pnl_multi_spec_list = value;
             }
         }
 
@@ -323,13 +323,13 @@ namespace EvviZo
         {
             get
             {
-                return kqn;
+                return _scrollbar_multi_spec;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqn = value;
+                _scrollbar_multi_spec = value;
             }
         }
 
@@ -337,22 +337,22 @@ namespace EvviZo
         {
             get
             {
-                return kqo;
+                return _rbtn_pet_multi;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = qu;
-                if (kqo != null)
+                EventHandler obj = rbtn_pet_multi_CheckedChanged;
+                if (_rbtn_pet_multi != null)
                 {
-                    kqo.CheckedChanged -= obj;
+                    _rbtn_pet_multi.CheckedChanged -= obj;
                 }
 
-                kqo = value;
-                if (kqo != null)
+                _rbtn_pet_multi = value;
+                if (_rbtn_pet_multi != null)
                 {
-                    kqo.CheckedChanged += obj;
+                    _rbtn_pet_multi.CheckedChanged += obj;
                 }
             }
         }
@@ -361,13 +361,13 @@ namespace EvviZo
         {
             get
             {
-                return kqp;
+                return _lbl_multi_payment_edit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqp = value;
+                _lbl_multi_payment_edit = value;
             }
         }
 
@@ -375,13 +375,13 @@ namespace EvviZo
         {
             get
             {
-                return kqq;
+                return _lbl_multi_payment_edit_cap;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqq = value;
+                _lbl_multi_payment_edit_cap = value;
             }
         }
 
@@ -389,22 +389,22 @@ namespace EvviZo
         {
             get
             {
-                return kqr;
+                return _lbl_open_depositedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = G9;
-                if (kqr != null)
+                EventHandler obj = lbl_open_depositedit_Click;
+                if (_lbl_open_depositedit != null)
                 {
-                    kqr.Click -= obj;
+                    _lbl_open_depositedit.Click -= obj;
                 }
 
-                kqr = value;
-                if (kqr != null)
+                _lbl_open_depositedit = value;
+                if (_lbl_open_depositedit != null)
                 {
-                    kqr.Click += obj;
+                    _lbl_open_depositedit.Click += obj;
                 }
             }
         }
@@ -413,22 +413,22 @@ namespace EvviZo
         {
             get
             {
-                return kqs;
+                return _lbl_close_depositedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = Gx;
-                if (kqs != null)
+                EventHandler obj = lbl_close_depositedit_Click;
+                if (_lbl_close_depositedit != null)
                 {
-                    kqs.Click -= obj;
+                    _lbl_close_depositedit.Click -= obj;
                 }
 
-                kqs = value;
-                if (kqs != null)
+                _lbl_close_depositedit = value;
+                if (_lbl_close_depositedit != null)
                 {
-                    kqs.Click += obj;
+                    _lbl_close_depositedit.Click += obj;
                 }
             }
         }
@@ -437,22 +437,22 @@ namespace EvviZo
         {
             get
             {
-                return kqt;
+                return _lbl_open_paymentedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = zu;
-                if (kqt != null)
+                EventHandler obj = lbl_open_paymentedit_Click;
+                if (_lbl_open_paymentedit != null)
                 {
-                    kqt.Click -= obj;
+                    _lbl_open_paymentedit.Click -= obj;
                 }
 
-                kqt = value;
-                if (kqt != null)
+                _lbl_open_paymentedit = value;
+                if (_lbl_open_paymentedit != null)
                 {
-                    kqt.Click += obj;
+                    _lbl_open_paymentedit.Click += obj;
                 }
             }
         }
@@ -461,22 +461,22 @@ namespace EvviZo
         {
             get
             {
-                return kqu;
+                return _lbl_close_paymentedit;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = zm;
-                if (kqu != null)
+                EventHandler obj = lbl_close_paymentedit_Click;
+                if (_lbl_close_paymentedit != null)
                 {
-                    kqu.Click -= obj;
+                    _lbl_close_paymentedit.Click -= obj;
                 }
 
-                kqu = value;
-                if (kqu != null)
+                _lbl_close_paymentedit = value;
+                if (_lbl_close_paymentedit != null)
                 {
-                    kqu.Click += obj;
+                    _lbl_close_paymentedit.Click += obj;
                 }
             }
         }
@@ -485,13 +485,13 @@ namespace EvviZo
         {
             get
             {
-                return kqv;
+                return _lbl_multi_payment_info;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqv = value;
+                _lbl_multi_payment_info = value;
             }
         }
 
@@ -499,13 +499,13 @@ namespace EvviZo
         {
             get
             {
-                return kqw;
+                return _pnl_payment_spread1_msg;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqw = value;
+                _pnl_payment_spread1_msg = value;
             }
         }
 
@@ -513,13 +513,13 @@ namespace EvviZo
         {
             get
             {
-                return kqx;
+                return _pnl_multi_payment_spread1_msg;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqx = value;
+                _pnl_multi_payment_spread1_msg = value;
             }
         }
 
@@ -527,13 +527,13 @@ namespace EvviZo
         {
             get
             {
-                return kqy;
+                return _lbl_spread1_msg2;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqy = value;
+                _lbl_spread1_msg2 = value;
             }
         }
 
@@ -541,13 +541,13 @@ namespace EvviZo
         {
             get
             {
-                return kqz;
+                return _lbl_spread1_msg1;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kqz = value;
+                _lbl_spread1_msg1 = value;
             }
         }
 
@@ -555,13 +555,13 @@ namespace EvviZo
         {
             get
             {
-                return kra;
+                return _Panel6;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kra = value;
+                _Panel6 = value;
             }
         }
 
@@ -569,13 +569,13 @@ namespace EvviZo
         {
             get
             {
-                return krb;
+                return _Panel7;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krb = value;
+                _Panel7 = value;
             }
         }
 
@@ -583,13 +583,13 @@ namespace EvviZo
         {
             get
             {
-                return krc;
+                return _Label65;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krc = value;
+                _Label65 = value;
             }
         }
 
@@ -597,13 +597,13 @@ namespace EvviZo
         {
             get
             {
-                return krd;
+                return _Label85;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krd = value;
+                _Label85 = value;
             }
         }
 
@@ -611,13 +611,13 @@ namespace EvviZo
         {
             get
             {
-                return kre;
+                return _gbx_multi_spread1_anicom;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                kre = value;
+                _gbx_multi_spread1_anicom = value;
             }
         }
 
@@ -625,13 +625,13 @@ namespace EvviZo
         {
             get
             {
-                return krf;
+                return _Label86;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krf = value;
+                _Label86 = value;
             }
         }
 
@@ -639,13 +639,13 @@ namespace EvviZo
         {
             get
             {
-                return krg;
+                return _pnl_spec_editing;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krg = value;
+                _pnl_spec_editing = value;
             }
         }
 
@@ -653,24 +653,24 @@ namespace EvviZo
         {
             get
             {
-                return krh;
+                return _cbbx_specselect_edit_disp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // Each selection change on the combo box calls br. The handler is moved when the
+                // Each selection change on the combo box calls cbbx_specselect_edit_disp_SelectedIndexChanged. The handler is moved when the
                 // control is replaced.
-                EventHandler obj = br;
-                if (krh != null)
+                EventHandler obj = cbbx_specselect_edit_disp_SelectedIndexChanged;
+                if (_cbbx_specselect_edit_disp != null)
                 {
-                    krh.SelectedIndexChanged -= obj;
+                    _cbbx_specselect_edit_disp.SelectedIndexChanged -= obj;
                 }
 
-                krh = value;
-                if (krh != null)
+                _cbbx_specselect_edit_disp = value;
+                if (_cbbx_specselect_edit_disp != null)
                 {
-                    krh.SelectedIndexChanged += obj;
+                    _cbbx_specselect_edit_disp.SelectedIndexChanged += obj;
                 }
             }
         }
@@ -679,22 +679,22 @@ namespace EvviZo
         {
             get
             {
-                return kri;
+                return _btn_copy_spec_detail;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = c8;
-                if (kri != null)
+                EventHandler obj = btn_copy_spec_detail_Click;
+                if (_btn_copy_spec_detail != null)
                 {
-                    kri.Click -= obj;
+                    _btn_copy_spec_detail.Click -= obj;
                 }
 
-                kri = value;
-                if (kri != null)
+                _btn_copy_spec_detail = value;
+                if (_btn_copy_spec_detail != null)
                 {
-                    kri.Click += obj;
+                    _btn_copy_spec_detail.Click += obj;
                 }
             }
         }
@@ -703,27 +703,27 @@ namespace EvviZo
         {
             get
             {
-                return krj;
+                return _tbx_diagnosis1_anicom_ipet_disp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // This text box carries two handlers, Leave to KS and Enter to KM. Both are
+                // This text box carries two handlers, Leave to tbx_diagnosis1_anicom_ipet_disp_Leave and Enter to tbx_diagnosis1_anicom_ipet_disp_Enter. Both are
                 // detached together and reattached together, so they stay paired.
-                EventHandler obj = KS;
-                EventHandler obj2 = KM;
-                if (krj != null)
+                EventHandler obj = tbx_diagnosis1_anicom_ipet_disp_Leave;
+                EventHandler obj2 = tbx_diagnosis1_anicom_ipet_disp_Enter;
+                if (_tbx_diagnosis1_anicom_ipet_disp != null)
                 {
-                    krj.Leave -= obj;
-                    krj.Enter -= obj2;
+                    _tbx_diagnosis1_anicom_ipet_disp.Leave -= obj;
+                    _tbx_diagnosis1_anicom_ipet_disp.Enter -= obj2;
                 }
 
-                krj = value;
-                if (krj != null)
+                _tbx_diagnosis1_anicom_ipet_disp = value;
+                if (_tbx_diagnosis1_anicom_ipet_disp != null)
                 {
-                    krj.Leave += obj;
-                    krj.Enter += obj2;
+                    _tbx_diagnosis1_anicom_ipet_disp.Leave += obj;
+                    _tbx_diagnosis1_anicom_ipet_disp.Enter += obj2;
                 }
             }
         }
@@ -732,26 +732,26 @@ namespace EvviZo
         {
             get
             {
-                return krk;
+                return _tbx_diagnosis2_anicom_ipet_disp;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // This follows the same paired Leave and Enter pattern, with K2 and KE.
-                EventHandler obj = K2;
-                EventHandler obj2 = KE;
-                if (krk != null)
+                // This follows the same paired Leave and Enter pattern, with tbx_diagnosis2_anicom_ipet_disp_Leave and tbx_diagnosis2_anicom_ipet_disp_Enter.
+                EventHandler obj = tbx_diagnosis2_anicom_ipet_disp_Leave;
+                EventHandler obj2 = tbx_diagnosis2_anicom_ipet_disp_Enter;
+                if (_tbx_diagnosis2_anicom_ipet_disp != null)
                 {
-                    krk.Leave -= obj;
-                    krk.Enter -= obj2;
+                    _tbx_diagnosis2_anicom_ipet_disp.Leave -= obj;
+                    _tbx_diagnosis2_anicom_ipet_disp.Enter -= obj2;
                 }
 
-                krk = value;
-                if (krk != null)
+                _tbx_diagnosis2_anicom_ipet_disp = value;
+                if (_tbx_diagnosis2_anicom_ipet_disp != null)
                 {
-                    krk.Leave += obj;
-                    krk.Enter += obj2;
+                    _tbx_diagnosis2_anicom_ipet_disp.Leave += obj;
+                    _tbx_diagnosis2_anicom_ipet_disp.Enter += obj2;
                 }
             }
         }
@@ -760,13 +760,13 @@ namespace EvviZo
         {
             get
             {
-                return krl;
+                return _lbl_multi_selfreg_print_info;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krl = value;
+                _lbl_multi_selfreg_print_info = value;
             }
         }
 
@@ -774,13 +774,13 @@ namespace EvviZo
         {
             get
             {
-                return krm;
+                return _lbl_selfreg_print_info;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krm = value;
+                _lbl_selfreg_print_info = value;
             }
         }
 
@@ -788,22 +788,22 @@ namespace EvviZo
         {
             get
             {
-                return krn;
+                return _btn_print_specsheet_setting_only;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = KX;
-                if (krn != null)
+                EventHandler obj = btn_print_specsheet_setting_only_Click;
+                if (_btn_print_specsheet_setting_only != null)
                 {
-                    krn.Click -= obj;
+                    _btn_print_specsheet_setting_only.Click -= obj;
                 }
 
-                krn = value;
-                if (krn != null)
+                _btn_print_specsheet_setting_only = value;
+                if (_btn_print_specsheet_setting_only != null)
                 {
-                    krn.Click += obj;
+                    _btn_print_specsheet_setting_only.Click += obj;
                 }
             }
         }
@@ -812,22 +812,22 @@ namespace EvviZo
         {
             get
             {
-                return kro;
+                return _btn_multi_print_specsheet_setting_only;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = KN;
-                if (kro != null)
+                EventHandler obj = btn_multi_print_specsheet_setting_only_Click;
+                if (_btn_multi_print_specsheet_setting_only != null)
                 {
-                    kro.Click -= obj;
+                    _btn_multi_print_specsheet_setting_only.Click -= obj;
                 }
 
-                kro = value;
-                if (kro != null)
+                _btn_multi_print_specsheet_setting_only = value;
+                if (_btn_multi_print_specsheet_setting_only != null)
                 {
-                    kro.Click += obj;
+                    _btn_multi_print_specsheet_setting_only.Click += obj;
                 }
             }
         }
@@ -836,22 +836,22 @@ namespace EvviZo
         {
             get
             {
-                return krp;
+                return _btn_print_receipt_withdrawal_setting_only;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler obj = KA;
-                if (krp != null)
+                EventHandler obj = btn_print_receipt_withdrawal_setting_only_Click;
+                if (_btn_print_receipt_withdrawal_setting_only != null)
                 {
-                    krp.Click -= obj;
+                    _btn_print_receipt_withdrawal_setting_only.Click -= obj;
                 }
 
-                krp = value;
-                if (krp != null)
+                _btn_print_receipt_withdrawal_setting_only = value;
+                if (_btn_print_receipt_withdrawal_setting_only != null)
                 {
-                    krp.Click += obj;
+                    _btn_print_receipt_withdrawal_setting_only.Click += obj;
                 }
             }
         }
@@ -860,7 +860,7 @@ namespace EvviZo
         {
             get
             {
-                return krq;
+                return _pbx_ins_payment_detail;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
@@ -868,16 +868,16 @@ namespace EvviZo
             {
                 // This is a MouseEventHandler rather than an EventHandler. D therefore receives
                 // the click position as well.
-                MouseEventHandler obj = D;
-                if (krq != null)
+                MouseEventHandler obj = pbx_ins_payment_detail_MouseClick;
+                if (_pbx_ins_payment_detail != null)
                 {
-                    krq.MouseClick -= obj;
+                    _pbx_ins_payment_detail.MouseClick -= obj;
                 }
 
-                krq = value;
-                if (krq != null)
+                _pbx_ins_payment_detail = value;
+                if (_pbx_ins_payment_detail != null)
                 {
-                    krq.MouseClick += obj;
+                    _pbx_ins_payment_detail.MouseClick += obj;
                 }
             }
         }
@@ -886,13 +886,13 @@ namespace EvviZo
         {
             get
             {
-                return krr;
+                return _lbl_disclaimer_specsheet;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                krr = value;
+                _lbl_disclaimer_specsheet = value;
             }
         }
 
@@ -915,15 +915,15 @@ namespace EvviZo
         {
             get
             {
-                // The calendar form reference is stored through Ф, not in a field declared in this
+                // The calendar form reference is stored through Accessors, not in a field declared in this
                 // file.
-                return FormAccount.Ф.υ((object)this);
+                return FormAccount.Accessors.GetFormCalendar((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetFormCalendar((object)this, value);
             }
         }
 
@@ -931,15 +931,15 @@ namespace EvviZo
         {
             get
             {
-                return FormAccount.Ф.bbym((object)this);
+                return FormAccount.Accessors.GetFormPrintSettingSpecSheet((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                // The getter reads through bbym, but the setter writes through the overload of Ф.υ
-                // that takes the value's type.
-                FormAccount.Ф.υ((object)this, value);
+                // The getter reads through GetFormPrintSettingSpecSheet and the setter writes through
+                // SetFormPrintSettingSpecSheet.
+                FormAccount.Accessors.SetFormPrintSettingSpecSheet((object)this, value);
             }
         }
 
@@ -947,13 +947,13 @@ namespace EvviZo
         {
             get
             {
-                return FormAccount.Ф.bbyn((object)this);
+                return FormAccount.Accessors.GetFormPrintSettingReceipt((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetFormPrintSettingReceipt((object)this, value);
             }
         }
 
@@ -961,13 +961,13 @@ namespace EvviZo
         {
             get
             {
-                return FormAccount.Ф.bbyo((object)this);
+                return FormAccount.Accessors.GetFormPrintSettingBill((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetFormPrintSettingBill((object)this, value);
             }
         }
 
@@ -977,7 +977,7 @@ namespace EvviZo
             // fires until the form is shown.
             Activated += FormAccount_Activated;
             Load += FormAccount_Load;
-            Shown += z3;
+            Shown += FormAccount_Shown;
 
             // Pixel sizes scale with MDIParentStart.APPSIZE and are rounded to the nearest
             // integer. For example, 250 at a factor of 1.2 gives 300. The checked conversion
@@ -991,7 +991,7 @@ namespace EvviZo
             ksg = Color.FromArgb(0, 96, 0);
 
             // The four secondary forms start with no instance. Their property setters run here, so
-            // the backing storage behind Ф is set explicitly.
+            // the backing storage behind Accessors is set explicitly.
             frm_calendar = null;
             frm_printsetting_specsheet = null;
             frm_printsetting_receipt = null;
@@ -999,34 +999,34 @@ namespace EvviZo
 
             // These tables are created empty here and filled by LoadRyokinMaster and
             // LoadRyokinCategoryMaster when the form loads.
-            ksl = new DataTable();
-            ksm = new DataTable();
-            ksn = 0m;
-            kso = 0;
-            ksp = 0;
+            _ryokinTable = new DataTable();
+            _ryokinCategoryTable = new DataTable();
+            _detailSubtotal = 0m;
+            _discountAmount = 0;
+            _discountRate = 0;
             ksq = 0;
             ksr = 0;
             kss = 0;
             kst = 0;
             ksu = 0;
             ksv = 0;
-            ksw = 0;
+            _depositApplied = 0;
             ksx = 0;
             ksy = 0m;
             ksz = 0;
-            kta = 0;
-            ktb = 0;
-            ktc = 0;
+            _billAmount = 0;
+            _cashPayment = 0;
+            _cardPayment = 0;
             ktd = 0;
             kte = 0;
             ktf = false;
-            // ktg starts at 0.5 as a decimal, not at zero like the neighbouring counters.
-            ktg = 0.5m;
+            // _coverageRate starts at 0.5 as a decimal, not at zero like the neighbouring counters.
+            _coverageRate = 0.5m;
             kth = 0;
             kti = 0;
             ktj = 0;
             ktk = 0;
-            ktn = false;
+            _isDiscountRate = false;
 
             // These layout values use the same APPSIZE scaling and rounding as above. For example,
             // 195 at a factor of 1.5 gives 292.5, which rounds to 292 because Math.Round rounds
@@ -1047,14 +1047,14 @@ namespace EvviZo
             kuc = new global::w.CustomerRecord();
             kud = new List<global::w.PetRecord>();
             kue = new global::w.PetRecord();
-            kuf = default(global::w.ac.DataSet_SpecIns);
+            _specIns = default(global::w.ac.DataSet_SpecIns);
             kuh = "";
-            kui = new List<FormAccount.AccountDataSet>();
+            _accountDataList = new List<FormAccount.AccountDataSet>();
             // kuj and kum start at 1. kum equal to 1 is the value that makes ReturnToSpecList run
-            // its wov() check.
+            // its ConfirmLeave() check.
             kuj = 1;
             kuk = new Hashtable();
-            kul = false;
+            _isMulti = false;
             kum = 1;
             kun = new DataTable();
             kuo = new List<global::w.ac.DataSet_SpecDetailCopyPaste>();
@@ -1063,9 +1063,9 @@ namespace EvviZo
             kuq = false;
             kur = "";
             kuu = 0;
-            // kuy is -1 until a category button is clicked. RyokinButton_MouseClick then
+            // _categoryIndex is -1 until a category button is clicked. RyokinButton_MouseClick then
             // overwrites it with the button's category id.
-            kuy = -1;
+            _categoryIndex = -1;
             kuz = "";
             kva = "";
             kvb = "";
@@ -1096,18 +1096,18 @@ namespace EvviZo
             kvz = 0m;
             kwa = "";
             kwb = "";
-            kwc = "";
+            _textBeforeEdit = "";
             kwd = false;
             kwe = new List<object[]>();
             kwf = false;
-            kwg = new Dictionary<int, string>();
+            _specTimeStamps = new Dictionary<int, string>();
             kwh = false;
             kwi = "";
             kwj = false;
             kwk = false;
             kwl = "";
             kwm = null;
-            kwn = new List<global::w.SpecSheetData>();
+            _specSheets = new List<global::w.SpecSheetData>();
 
             // These three sizes are scaled the same way as the other layout values.
             kwo = checked((int)Math.Round((double)(10f * MDIParentStart.APPSIZE)));
@@ -1129,7 +1129,7 @@ namespace EvviZo
             kxd = 0m;
             kxe = 0m;
             kxf = 0m;
-            kxg = "";
+            _multiAccountDateBeforeEdit = "";
             kxh = 0m;
             kxi = 0m;
             kxj = "";
@@ -1137,7 +1137,7 @@ namespace EvviZo
             kxl = null;
             kxm = false;
             // The timer is created here but is not started in the constructor.
-            kxn = new System.Windows.Forms.Timer();
+            _timerTooltip = new System.Windows.Forms.Timer();
             kxo = null;
             kxp = null;
             kxq = (string)global::g.kk.zkn();
@@ -1147,18 +1147,18 @@ namespace EvviZo
             kxu = (string)global::g.kk.ashj();
             kxv = (string)global::g.kk.zko();
             kxw = (string)global::g.kk.zkp();
-            kxx = null;
+            _tickTimer = null;
             kxy = false;
             kxz = new List<string[]>();
             kya = 220;
             // This path is built from the application's startup folder followed by a fixed
             // relative part.
             kyb = string.Concat(Application.StartupPath, (string)global::g.kk.alqz());
-            kyc = null;
+            _debugLog = null;
 
-            // wlq() runs after every field above has been given its starting value.
-            wlq();
-            // ksd is assigned only after wlq() returns. Anything wlq() reads from ksd still has
+            // InitializeComponent() runs after every field above has been given its starting value.
+            InitializeComponent();
+            // ksd is assigned only after InitializeComponent() returns. Anything InitializeComponent() reads from ksd still has
             // the default Color.
             ksd = Color.FromArgb(238, 255, 238);
         }
@@ -1230,12 +1230,12 @@ namespace EvviZo
 
         private void ReturnToSpecList(object sender, EventArgs e)
         {
-            // When kum is 1, leaving for the record list depends on wov(). If it returns true,
+            // When kum is 1, leaving for the record list depends on ConfirmLeave(). If it returns true,
             // wE() runs first. If it returns false, the method returns and the mode and hiding
             // event are left unchanged.
             if (kum == 1)
             {
-                if (wov())
+                if (ConfirmLeave())
                 {
                     wE();
                 }
@@ -1260,24 +1260,24 @@ namespace EvviZo
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.AddFormHiding((object)this, value);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                FormAccount.Ф.bbyq((object)this, value);
+                FormAccount.Accessors.RemoveFormHiding((object)this, value);
             }
         }
 
         private void RaiseFormHiding(object sender, EventArgs e)
         {
-            // wnz() runs before any subscriber is notified. It also runs when no subscriber
+            // ClosePopups() runs before any subscriber is notified. It also runs when no subscriber
             // exists.
-            wnz();
+            ClosePopups();
             // The delegate is copied to a local variable before the null check. A handler removed
             // between the check and the call then cannot cause a NullReferenceException.
-            FormAccount.FormHidingEventHandler handler = kuv;
+            FormAccount.FormHidingEventHandler handler = FormHidingEvent;
             if (handler != null)
             {
                 handler.Invoke(sender, e);
@@ -1286,42 +1286,42 @@ namespace EvviZo
 
         public void RefreshSpecData(string karte_no)
         {
-            // The chart number is handed to Ф.υ. An empty string is passed through unchanged.
-            FormAccount.Ф.υ((object)this, karte_no);
+            // The chart number is handed to Accessors.SetPetId. An empty string is passed through unchanged.
+            FormAccount.Accessors.SetPetId((object)this, karte_no);
         }
 
         // 料金マスタの読み込み
         private void LoadRyokinMaster()
         {
             // The table is cleared before filling, so reloading does not duplicate rows. If the
-            // query throws, the exception is swallowed and ksl stays empty.
-            ksl.Clear();
+            // query throws, the exception is swallowed and _ryokinTable stays empty.
+            _ryokinTable.Clear();
             try
             {
                 // The query text is the prefix from g.kk.ypv() followed by the table name, run on
                 // the connection in w.ac.ConnectionString2.
                 SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN), global::w.ac.ConnectionString2);
-                adapter.Fill(ksl);
+                adapter.Fill(_ryokinTable);
             }
             catch (Exception)
             {
             }
 
-            // The default selection always runs, even after a failed fill. In that case kuw
+            // The default selection always runs, even after a failed fill. In that case _selectedRows
             // becomes an empty array rather than null.
-            kuw = ksl.Select((string)global::g.kk.zkm());
+            _selectedRows = _ryokinTable.Select((string)global::g.kk.zkm());
         }
 
         // 料金カテゴリマスタの読み込み
         private void LoadRyokinCategoryMaster()
         {
             // This is cleared before filling for the same reason as the fee table. A failed query
-            // leaves ksm empty without any error reaching the user.
-            ksm.Clear();
+            // leaves _ryokinCategoryTable empty without any error reaching the user.
+            _ryokinCategoryTable.Clear();
             try
             {
                 SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)global::g.kk.ypv(), global::w.ac.MST_RYOKIN_CATEGORY), global::w.ac.ConnectionString2);
-                adapter.Fill(ksm);
+                adapter.Fill(_ryokinCategoryTable);
             }
             catch (Exception)
             {
@@ -1332,15 +1332,15 @@ namespace EvviZo
         {
             get
             {
-                // The drop-down reference is read through bbyp and written through Ф.υ. It holds
+                // The drop-down reference is read through GetDropDownItems and written through SetDropDownItems. It holds
                 // only the most recently created DropDownItems.
-                return FormAccount.Ф.bbyp((object)this);
+                return FormAccount.Accessors.GetDropDownItems((object)this);
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                FormAccount.Ф.υ((object)this, value);
+                FormAccount.Accessors.SetDropDownItems((object)this, value);
             }
         }
 
@@ -1351,8 +1351,8 @@ namespace EvviZo
             // and non-numeric text makes Conversions.ToInteger throw InvalidCastException.
             int categoryId = Conversions.ToInteger(button.Tag.ToString());
             // The category is recorded before the branch, so both the drop-down path and the
-            // filter path leave kuy pointing at the last category clicked.
-            kuy = categoryId;
+            // filter path leave _categoryIndex pointing at the last category clicked.
+            _categoryIndex = categoryId;
 
             // A click within 25 pixels of the button's right edge opens the item drop-down for the
             // category. A click anywhere else filters the fee rows to that category. For example,
@@ -1364,7 +1364,7 @@ namespace EvviZo
                 // to screen coordinates. The drop-down therefore opens just under the button's
                 // bottom edge, aligned with its left side.
                 Point location = button.PointToScreen(new Point(-1, checked(button.Height - 2)));
-                List<string[]> items = this.a(categoryId);
+                List<string[]> items = this.SetCategory(categoryId);
                 List<string> ids = new List<string>();
                 List<string> names = new List<string>();
                 // Each entry must have at least two elements. Element 0 becomes the id and element
@@ -1385,9 +1385,9 @@ namespace EvviZo
             {
                 // The category id is appended to the filter prefix to build the DataTable.Select
                 // expression. For example, category 3 produces the prefix followed by "3". The
-                // resulting rows replace kuw before they are passed on.
-                kuw = ksl.Select(string.Concat((string)global::g.kk.zef(), Conversions.ToString(categoryId)));
-                this.a(kuw);
+                // resulting rows replace _selectedRows before they are passed on.
+                _selectedRows = _ryokinTable.Select(string.Concat((string)global::g.kk.zef(), Conversions.ToString(categoryId)));
+                this.ShowRyokinList(_selectedRows);
             }
         }
 

@@ -8,7 +8,7 @@ namespace EvviZo
 {
     public partial class FormAccount
     {
-        private void vL(object sender, System.EventArgs e)
+        private void tbx_account_date_Leave(object sender, System.EventArgs e)
         {
             var txb_ = (TextBox)sender;
             if (kum == 2)
@@ -19,7 +19,7 @@ namespace EvviZo
                     DateTime date_ = Conversions.ToDate(txb_.Text);
                     // A valid date is rewritten in the standard format. An invalid date shows a
                     // message with today's date in two formats as examples, then restores the text
-                    // kept in kwc on entry.
+                    // kept in _textBeforeEdit on entry.
                     tempVar.Text = date_.ToString((string)g.kk.ydn());
                 }
                 else
@@ -35,14 +35,14 @@ namespace EvviZo
                     dialog.ShowDialog(this);
                     txb_.Focus();
                     // Focus is set before the text is restored, so the user stays on the field.
-                    txb_.Text = kwc;
+                    txb_.Text = _textBeforeEdit;
                 }
             }
         }
 
-        private void q7(object sender, System.EventArgs e)
+        private void cbbx_attending_SelectedIndexChanged(object sender, System.EventArgs e)
         {
-            kuf.attending = q();
+            _specIns.attending = GetAttendingName();
         }
         private void qW(object sender, System.EventArgs e)
         {
@@ -61,30 +61,30 @@ namespace EvviZo
             kwb = ((TextBox)sender).Text;
         }
 
-        private void __n4e07408562bedb8b60ce05c1(int counts)
+        private void ResetSpecInsurance(int counts)
         {
-            kuf.is_use = false;
-            kuf.approval_no = "";
-            kuf.approval_dtime = "";
-            kuf.web_result = false;
-            kuf.coverage_rate = 0;
-            kuf.outpatient_date = "";
-            kuf.inpatient_date = "";
-            kuf.discharge_date = "";
-            kuf.op_date = "";
-            kuf.outpatient_count = 0;
-            kuf.inpatient_count = 0;
-            kuf.op_count = 0;
-            kuf.exempt = "";
-            kuf.coverage_rate_fromweb = 0;
-            kuf.method = "";
-            kuf.msg1 = "";
-            kuf.msg2 = "";
-            kuf.msg3 = "";
-            kuf.anicom_recept_id = "";
+            _specIns.is_use = false;
+            _specIns.approval_no = "";
+            _specIns.approval_dtime = "";
+            _specIns.web_result = false;
+            _specIns.coverage_rate = 0;
+            _specIns.outpatient_date = "";
+            _specIns.inpatient_date = "";
+            _specIns.discharge_date = "";
+            _specIns.op_date = "";
+            _specIns.outpatient_count = 0;
+            _specIns.inpatient_count = 0;
+            _specIns.op_count = 0;
+            _specIns.exempt = "";
+            _specIns.coverage_rate_fromweb = 0;
+            _specIns.method = "";
+            _specIns.msg1 = "";
+            _specIns.msg2 = "";
+            _specIns.msg3 = "";
+            _specIns.anicom_recept_id = "";
             // All insurance fields are reset to defaults before the screen is refreshed, so values
             // from the previous claim do not carry over.
-            v();
+            ShowSpecInsurance();
             global::w.EtcFunction.ShowNotice((string)g.kk.arzo(), this);
             this.a(kuc.mf, true);
             h(false);
@@ -110,7 +110,7 @@ namespace EvviZo
             return dt;
         }
 
-        private System.Data.DataTable woi(int custid)
+        private System.Data.DataTable GetLastSpec(int custid)
         {
             System.Data.DataTable result = new System.Data.DataTable();
             try
@@ -246,18 +246,18 @@ namespace EvviZo
 
         public void ShowPrintForm_Receipt_Deposit_Withdrawal(bool is_copies)
         {
-            FormAccount.Ф.bbyl(this, is_copies);
+            FormAccount.Accessors.ShowPrintForm_Receipt_Deposit_Withdrawal(this, is_copies);
         }
 
-        private void qA(object sender, System.EventArgs e)
+        private void tbx_account_date_Enter(object sender, System.EventArgs e)
         {
             var textbox_ = (TextBox)sender;
-            kwc = textbox_.Text;
+            _textBeforeEdit = textbox_.Text;
         }
         private void kyf(object sender, System.Windows.Forms.MouseEventArgs e)
         {
         }
-        private void qj(object sender, System.EventArgs e)
+        private void tbx_bill_limitdate_Validated(object sender, System.EventArgs e)
         {
             var textBox2_ = (TextBox)sender;
             var strErrMsg_ = "";
@@ -272,14 +272,14 @@ namespace EvviZo
             {
                 DialogDefault dialog = new DialogDefault(strErrMsg_, (string)g.kk.yxp(), MessageBoxButtons.OK, System.Drawing.SystemIcons.Exclamation);
                 dialog.ShowDialog(this);
-                textBox2_.Text = kwc;
-                // kwc is cleared after the restore, so a later failure cannot bring back an older
+                textBox2_.Text = _textBeforeEdit;
+                // _textBeforeEdit is cleared after the restore, so a later failure cannot bring back an older
                 // value.
-                kwc = "";
+                _textBeforeEdit = "";
                 textBox2_.Focus();
             }
         }
-        private void q0(object sender, System.EventArgs e)
+        private void tbx_payback_withdrawal_amount_Enter(object sender, System.EventArgs e)
         {
             ((TextBox)sender).SelectAll();
         }
@@ -288,10 +288,10 @@ namespace EvviZo
             ((TextBox)sender).SelectAll();
         }
 
-        private void q3(object sender, System.EventArgs e)
+        private void tbx_bill_limitdate_Enter(object sender, System.EventArgs e)
         {
             var tmxb = (TextBox)sender;
-            kwc = tmxb.Text;
+            _textBeforeEdit = tmxb.Text;
         }
         private void p(object sender, System.Windows.Forms.MouseEventArgs e)
         {
@@ -301,7 +301,7 @@ namespace EvviZo
             var textbox_ = (TextBox)sender;
             textbox_.SelectAll();
         }
-        private void wU(object sender, System.Windows.Forms.KeyPressEventArgs e)
+        private void tbx_payback_withdrawal_amount_KeyPress(object sender, System.Windows.Forms.KeyPressEventArgs e)
         {
             var textbox_ = (TextBox)sender;
 
@@ -368,20 +368,20 @@ namespace EvviZo
 
         public void ShowPrintForm_Bill(bool is_copies, bool is_feeburden)
         {
-            FormAccount.Ф.υ(this, is_copies, is_feeburden);
+            FormAccount.Accessors.ShowPrintForm_Bill(this, is_copies, is_feeburden);
         }
 
-        private void qU(object sender, System.EventArgs e)
+        private void tbx_bill_date_Enter(object sender, System.EventArgs e)
         {
             var textbox_ = (TextBox)sender;
-            kwc = textbox_.Text;
+            _textBeforeEdit = textbox_.Text;
         }
         private void Z(object sender, System.Windows.Forms.MouseEventArgs e)
         {
             ((TextBox)sender).SelectAll();
         }
 
-        private void q5(object sender, System.EventArgs e)
+        private void tbx_bill_date_Validated(object sender, System.EventArgs e)
         {
             var textBox5_ = (TextBox)sender;
             var strErrMsg_ = "";
@@ -390,14 +390,14 @@ namespace EvviZo
                 var tempVar = textBox5_;
                 DateTime date_ = Conversions.ToDate(textBox5_.Text);
                 tempVar.Text = date_.ToString((string)g.kk.ydn());
-                kwc = "";
+                _textBeforeEdit = "";
             }
             else
             {
                 DialogDefault dialog = new DialogDefault(strErrMsg_, (string)g.kk.yxp(), MessageBoxButtons.OK, System.Drawing.SystemIcons.Exclamation);
                 dialog.ShowDialog(this);
-                textBox5_.Text = kwc;
-                kwc = "";
+                textBox5_.Text = _textBeforeEdit;
+                _textBeforeEdit = "";
                 textBox5_.Focus();
             }
         }
@@ -479,7 +479,7 @@ namespace EvviZo
 
         public void ShowPrintForm_Receipt_Normal(bool is_copies, string receipt_no, string sequential_no, string proviso)
         {
-            FormAccount.Ф.υ(this, is_copies, receipt_no, sequential_no, proviso);
+            FormAccount.Accessors.ShowPrintForm_Receipt_Normal(this, is_copies, receipt_no, sequential_no, proviso);
         }
         private bool W(int custid)
         {
@@ -518,7 +518,7 @@ namespace EvviZo
             }
             return false;
         }
-        private int x(int custid)
+        private int InsertVisitor(int custid)
         {
             // -1 is returned when the customer query finds no row or the insert fails.
             var sequencial_no_ = -1;
@@ -640,10 +640,10 @@ namespace EvviZo
                 var _depositLine = ((string)g.kk.arpr()).PadRight(20 - _deposit.Length) + _deposit;
                 _view = _receivedLine + _depositLine;
             }
-            else if (kta > 0 && kta == ktc)
+            else if (_billAmount > 0 && _billAmount == _cardPayment)
             {
 
-                var _after_fee = ktc.ToString((string)g.kk.yie());
+                var _after_fee = _cardPayment.ToString((string)g.kk.yie());
                 var _fee = "";
 
                 if (global::w.ClinicSettings.xkq())
@@ -657,18 +657,18 @@ namespace EvviZo
 
                 _view = _fee.PadRight(40);
             }
-            else if (ksw > 0)
+            else if (_depositApplied > 0)
             {
 
                 // The absolute value is shown, and the sign only chooses the label: negative
                 // amounts use the arpt label.
-                var _random = Math.Abs(kta);
+                var _random = Math.Abs(_billAmount);
                 var _before_random = _random.ToString((string)g.kk.yie());
                 var _foorcc = ksx.ToString((string)g.kk.yie());
 
                 string _firstLine;
 
-                if (kta < Decimal.Zero)
+                if (_billAmount < Decimal.Zero)
                 {
                     _firstLine = ((string)g.kk.arpt()).PadRight(20 - _before_random.Length) + _before_random;
                 }
@@ -687,27 +687,27 @@ namespace EvviZo
                 string _changed = "";
 
                 //返金
-                if ((ktd > kta))
+                if ((ktd > _billAmount))
                 {
-                    var _diff = (ktd - kta).ToString((string)g.kk.yie());
+                    var _diff = (ktd - _billAmount).ToString((string)g.kk.yie());
                     _fund = ((string)g.kk.arvx()).PadRight(20 - _diff.Length) + _diff;
                     _view = _fund.PadRight(40);
                 }
                 else
                 {
-                    // With no number given, the amount and ktd are shown. Otherwise, kyd(uyi5_) is
-                    // called twice and the difference from kta is shown on the second line.
+                    // With no number given, the amount and ktd are shown. Otherwise, ToInteger(uyi5_) is
+                    // called twice and the difference from _billAmount is shown on the second line.
                     if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(uyi5_, "", false) == 0)
                     {
-                        var _current = kta.ToString((string)g.kk.yie());
+                        var _current = _billAmount.ToString((string)g.kk.yie());
                         var _got = ktd.ToString((string)g.kk.yie());
                         _fund = ((string)g.kk.arpv()).PadRight(20 - _current.Length) + _current;
                         _changed = ((string)g.kk.arpq()).PadRight(20 - _got.Length) + _got;
                     }
                     else
                     {
-                        var _origin = kyd(uyi5_).ToString((string)g.kk.yie());
-                        var _amount = (kyd(uyi5_) - kta).ToString((string)g.kk.yie());
+                        var _origin = ToInteger(uyi5_).ToString((string)g.kk.yie());
+                        var _amount = (ToInteger(uyi5_) - _billAmount).ToString((string)g.kk.yie());
                         _fund = ((string)g.kk.arpw()).PadRight(20 - _origin.Length) + _origin;
                         _changed = ((string)g.kk.arpx()).PadRight(20 - _amount.Length) + _amount;
                     }
@@ -736,7 +736,7 @@ namespace EvviZo
             }
         }
 
-        private void t(object sender, System.Windows.Forms.PaintEventArgs e)
+        private void btn_attending_default_page1_Paint(object sender, System.Windows.Forms.PaintEventArgs e)
         {
 
             var btn = (System.Windows.Forms.Button)sender;
@@ -764,7 +764,7 @@ namespace EvviZo
                 }
             }
         }
-        private void M(object sender, System.Windows.Forms.PaintEventArgs e)
+        private void btn_cashier_default_Paint(object sender, System.Windows.Forms.PaintEventArgs e)
         {
 
             var btn = (System.Windows.Forms.Button)sender;

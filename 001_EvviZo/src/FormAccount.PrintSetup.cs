@@ -463,7 +463,7 @@ namespace EvviZo
             kxo.AutomaticDelay = 500;
             kxo.AutoPopDelay = 7000;
             kxo.Font = new Font((string)kk.xmq(), 8f, FontStyle.Regular);
-            kxo.Popup += kym;
+            kxo.Popup += ToolTip_Popup;
         }
 
         private void HideToolTip(object sender, RowColEventArgs args)
@@ -477,7 +477,7 @@ namespace EvviZo
             kxp.AutomaticDelay = 500;
             kxp.AutoPopDelay = 7000;
             kxp.Font = new Font((string)kk.xmq(), 8f, FontStyle.Regular);
-            kxp.Popup += kyn;
+            kxp.Popup += NoteToolTip_Popup;
         }
 
         private void ShowNoteToolTip(object sender, RowColEventArgs args)
@@ -492,7 +492,7 @@ namespace EvviZo
                     if (mouseRow >= c1FlexGrid.Rows.Fixed && mouseCol == c1FlexGrid.Cols.IndexOf((string)kk.yxn()))
                     {
                         string text = Conversions.ToString(c1FlexGrid[mouseRow, c1FlexGrid.Cols.IndexOf((string)kk.ypt())]);
-                        DataRow[] array = ksl.Select((string)kk.yyw() + text);
+                        DataRow[] array = _ryokinTable.Select((string)kk.yyw() + text);
                         if (array.Length > 0)
                         {
                             string text2 = Conversions.ToString(array[0][(string)kk.zak()]);
@@ -676,14 +676,14 @@ namespace EvviZo
 
         private void StartTickTimer()
         {
-            if (kxx == null)
+            if (_tickTimer == null)
             {
-                kxx = new Timer();
-                kxx.Interval = 30;
-                kxx.Tag = 0;
-                kxx.Tick += kyo;
+                _tickTimer = new Timer();
+                _tickTimer.Interval = 30;
+                _tickTimer.Tag = 0;
+                _tickTimer.Tick += TickTimer_Tick;
             }
-            kxx.Start();
+            _tickTimer.Start();
         }
 
         private bool CheckSetting(int number, string value)

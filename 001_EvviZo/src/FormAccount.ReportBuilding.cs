@@ -492,8 +492,8 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// Runs only in mode kum 2. kxy stays true while wnz runs and is cleared in finally, even
-        /// if wnz throws.
+        /// Runs only in mode kum 2. kxy stays true while ClosePopups runs and is cleared in finally, even
+        /// if ClosePopups throws.
         /// </summary>
         internal void wnv()
         {
@@ -502,7 +502,7 @@ namespace EvviZo
                 kxy = true;
                 try
                 {
-                    wnz();
+                    ClosePopups();
                 }
                 catch (Exception ex)
                 {
@@ -520,7 +520,7 @@ namespace EvviZo
         /// Answering Yes clears kxm, so later calls return true without asking again. In every
         /// other state the call returns true.
         /// </summary>
-        internal bool wb()
+        internal bool ConfirmLeave()
         {
             bool ret = false;
             if (kum == 1 && kxm == true)
@@ -545,23 +545,23 @@ namespace EvviZo
 
         /// <summary>
         /// Opens the insurance calculation dialog. The daily limit from msg3 is used only for the
-        /// guideline method, with an inpatient count of 0 or 1, and only when msg3 passes wos.
+        /// guideline method, with an inpatient count of 0 or 1, and only when msg3 passes IsNumeric.
         /// Otherwise it stays 0.
         /// </summary>
-        private void D(object sender, MouseEventArgs e)
+        private void pbx_ins_payment_detail_MouseClick(object sender, MouseEventArgs e)
         {
 
             try
             {
-                decimal ins_upper_limit = new decimal(wmd());
+                decimal ins_upper_limit = new decimal(GetInsuranceShare());
 
                 decimal ins_upper_limit_byday_2 = 0;
-                if (kuf.method == cls_Ins.const_InsMethod_guideline_Rule && kuf.inpatient_count <= 1 && wos(kuf.msg3))
+                if (_specIns.method == cls_Ins.const_InsMethod_guideline_Rule && _specIns.inpatient_count <= 1 && IsNumeric(_specIns.msg3))
                 {
-                    ins_upper_limit_byday_2 = Conversions.ToDecimal(kuf.msg3);
+                    ins_upper_limit_byday_2 = Conversions.ToDecimal(_specIns.msg3);
                 }
 
-                string type_warimodoshi = kuf.ins_plancode;
+                string type_warimodoshi = _specIns.ins_plancode;
                 // Only the first character of the plan code selects the rule. An empty plan code
                 // throws here, and the catch turns that into a warning.
                 var type_warimodoshistr = type_warimodoshi.Substring(0, 1);
@@ -571,7 +571,7 @@ namespace EvviZo
                     case var rule when rule == cls_Ins.const_BenefitBasedRule_NYUUIN || rule == cls_Ins.const_BenefitBasedRule_SYUUIN:
                         // The daily payment maximum is looked up only for the two benefit-based
                         // rules. Every other plan gets 0.
-                        ins_payment_max_byday = cls_Glb.GetInsPaymentMaxByDay(kuf.ins_plancode, kth, kti, ktj);
+                        ins_payment_max_byday = cls_Glb.GetInsPaymentMaxByDay(_specIns.ins_plancode, kth, kti, ktj);
                         break;
 
                     default:
@@ -579,7 +579,7 @@ namespace EvviZo
                         break;
                 }
 
-                var f = new DialogInsCalcResult(type_warimodoshistr, ktg, ksn, kso, ins_upper_limit, ins_upper_limit_byday_2, ins_payment_max_byday);
+                var f = new DialogInsCalcResult(type_warimodoshistr, _coverageRate, _detailSubtotal, _discountAmount, ins_upper_limit, ins_upper_limit_byday_2, ins_payment_max_byday);
                 f.ShowDialog(this);
             }
             catch (Exception ex)
@@ -600,7 +600,7 @@ namespace EvviZo
                 int kind = -1;
                 string mf = kuc.mf;
                 int edano = -1;
-                decimal amount = new decimal(kyd(xv.Text));
+                decimal amount = new decimal(ToInteger(_tbx_payback_withdrawal_amount.Text));
                 cls_common.a(kind, mf, edano, "", "", "", "", "", amount);
             }
             catch (Exception)
@@ -760,7 +760,7 @@ namespace EvviZo
         /// Writes text to a time-stamped log file in the Log folder two directories above the
         /// assembly's folder. The folder is created if missing.
         /// </summary>
-        private void E(string text)
+        private void WriteLog(string text)
         {
 
             DateTime sday = DateAndTime.Now;
@@ -809,27 +809,27 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// Collects transfer text in kyc, creating the buffer on first use.
+        /// Collects transfer text in _debugLog, creating the buffer on first use.
         /// </summary>
-        private void S(string jfurikome_str)
+        private void AppendLog(string jfurikome_str)
         {
-            if (kyc == null)
+            if (_debugLog == null)
             {
-                kyc = new StringBuilder();
+                _debugLog = new StringBuilder();
             }
-            kyc.Append(jfurikome_str);
+            _debugLog.Append(jfurikome_str);
         }
 
         /// <summary>
         /// Writes the collected text as one log file and then discards the buffer, so the next S
         /// starts a new file. Calling this with nothing collected does nothing.
         /// </summary>
-        private void cQ()
+        private void FlushLog()
         {
-            if (kyc != null)
+            if (_debugLog != null)
             {
-                E(kyc.ToString());
-                kyc = null;
+                WriteLog(_debugLog.ToString());
+                _debugLog = null;
             }
         }
 
@@ -872,7 +872,7 @@ namespace EvviZo
         /// Timer handler that needs two ticks. The first tick only sets Tag to 1. The second stops
         /// the timer, resets Tag to 0 and sends the key once.
         /// </summary>
-        private static void kyo(object obj, EventArgs ev)
+        private static void TickTimer_Tick(object obj, EventArgs ev)
         {
             var t = (System.Windows.Forms.Timer)obj;
             if (Conversions.ToInteger(t.Tag) == 1)
@@ -895,15 +895,15 @@ namespace EvviZo
         {
         }
 
-        internal partial class Ф
+        internal partial class Accessors
         {
-            public Ф()
+            public Accessors()
             {
             }
 
-            internal static FormCalendar υ(object form)
+            internal static FormCalendar GetFormCalendar(object form)
             {
-                FormCalendar calendar = ((FormAccount)form).ksh;
+                FormCalendar calendar = ((FormAccount)form)._frm_calendar;
                 return calendar;
             }
 
@@ -912,42 +912,42 @@ namespace EvviZo
             /// because a newly created delegate for the same target and method compares equal, so
             /// the handler is never attached twice.
             /// </summary>
-            internal static void υ(object form, FormCalendar value)
+            internal static void SetFormCalendar(object form, FormCalendar value)
             {
                 FormAccount owner = (FormAccount)form;
                 FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_calendar_close);
-                if (owner.ksh != null)
+                if (owner._frm_calendar != null)
                 {
-                    owner.ksh.FormClosed -= handler;
+                    owner._frm_calendar.FormClosed -= handler;
                 }
-                owner.ksh = value;
-                if (owner.ksh != null)
+                owner._frm_calendar = value;
+                if (owner._frm_calendar != null)
                 {
-                    owner.ksh.FormClosed += handler;
+                    owner._frm_calendar.FormClosed += handler;
                 }
             }
 
-            internal static FormPrintSettingSpecSheet bbym(object form)
+            internal static FormPrintSettingSpecSheet GetFormPrintSettingSpecSheet(object form)
             {
-                FormPrintSettingSpecSheet settingForm = ((FormAccount)form).ksi;
+                FormPrintSettingSpecSheet settingForm = ((FormAccount)form)._frm_printsetting_specsheet;
                 return settingForm;
             }
 
             /// <summary>
-            /// Same pattern for the print settings form, using handler c.
+            /// Same pattern for the print settings form, using handler frm_printsetting_specsheet_FormClosed.
             /// </summary>
-            internal static void υ(object form, FormPrintSettingSpecSheet value)
+            internal static void SetFormPrintSettingSpecSheet(object form, FormPrintSettingSpecSheet value)
             {
                 FormAccount owner = (FormAccount)form;
-                FormClosedEventHandler handler = new FormClosedEventHandler(owner.c);
-                if (owner.ksi != null)
+                FormClosedEventHandler handler = new FormClosedEventHandler(owner.frm_printsetting_specsheet_FormClosed);
+                if (owner._frm_printsetting_specsheet != null)
                 {
-                    owner.ksi.FormClosed -= handler;
+                    owner._frm_printsetting_specsheet.FormClosed -= handler;
                 }
-                owner.ksi = value;
-                if (owner.ksi != null)
+                owner._frm_printsetting_specsheet = value;
+                if (owner._frm_printsetting_specsheet != null)
                 {
-                    owner.ksi.FormClosed += handler;
+                    owner._frm_printsetting_specsheet.FormClosed += handler;
                 }
             }
         }

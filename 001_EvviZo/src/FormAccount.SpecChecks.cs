@@ -67,16 +67,16 @@ namespace EvviZo
 
 		}
 		//????
-		private void __n7902699be42c8a8e46fbbb45(DataTable tableSub)
+		private void StoreSpecTimeStamps(DataTable tableSub)
 		{
-			kwg.Clear();
+			_specTimeStamps.Clear();
 			foreach (DataRow row in tableSub.Rows)
 			{
 				int serialnumber_detail = Conversions.ToInteger(row[(string)ks.yhl()]);
-				if (!(kwg.ContainsKey(serialnumber_detail)))
+				if (!(_specTimeStamps.ContainsKey(serialnumber_detail)))
 				{
 					string time_stamp = (Information.IsDBNull(row[(string)ks.yxx()]) == false) ? Conversions.ToString(row[(string)ks.yxx()]) : "";
-					kwg.Add(serialnumber_detail, time_stamp);
+					_specTimeStamps.Add(serialnumber_detail, time_stamp);
 				}
 			}
 		}
@@ -85,7 +85,7 @@ namespace EvviZo
 		{
 			bool result = true;
 			//????????
-			if (specNumber != -1 && kwg.ContainsKey(specNumber))
+			if (specNumber != -1 && _specTimeStamps.ContainsKey(specNumber))
 			{
 				//??????????
 				switch (global::w.EtcFunction.xet())
@@ -94,7 +94,7 @@ namespace EvviZo
 					case ac.ProductType.Premium:
 					case ac.ProductType.Core:
 						//???????
-						string original_time_stamp = kwg[specNumber];
+						string original_time_stamp = _specTimeStamps[specNumber];
 
 						//???????????
 						if (!global::w.EtcFunction.a(original_time_stamp, specNumber))
@@ -113,7 +113,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private bool wol()
+		private bool CheckSpecTimeStamps()
 		{
 			bool result = false;
 			try
@@ -130,9 +130,9 @@ namespace EvviZo
 				foreach (DataRow subrow in tableSub.Rows)
 				{
 					int serialnumber = Conversions.ToInteger(subrow[(string)ks.yhl()]);
-					if (kwg.ContainsKey(serialnumber))
+					if (_specTimeStamps.ContainsKey(serialnumber))
 					{
-						string original_time_stamp = kwg[serialnumber];
+						string original_time_stamp = _specTimeStamps[serialnumber];
 						string this_time_stamp = Conversions.ToString(subrow[(string)ks.yxx()]);
 						//???????????
 						if (Operators.CompareString(original_time_stamp, this_time_stamp, false) != 0)
@@ -468,28 +468,28 @@ namespace EvviZo
 		/// <summary>
 		/// ????????????
 		/// </summary>
-		private void Ke(object sender, EventArgs e)
+		private void cbbx_multi_payment_creditcardcorp_SelectedIndexChanged(object sender, EventArgs e)
 		{
 			wms();
 		}
 
 
-		private void K8(object sender, EventArgs e)
+		private void lbl_multi_payment_title_TextChanged(object sender, EventArgs e)
 		{
 
-			xY.Text = xp.Text;
+			_lbl_multi_payment_edit_cap.Text = _lbl_multi_payment_title.Text;
 		}
 
 
-		private void Kv(object sender, EventArgs e)
+		private void lbl_multi_payment_TextChanged(object sender, EventArgs e)
 		{
 
-			xI.Text = xU.Text;
+			_lbl_multi_payment_edit.Text = _lbl_multi_payment.Text;
 		}
 
-		private void KG(object sender, EventArgs e)
+		private void tbx_multi_account_date_Enter(object sender, EventArgs e)
 		{
-			kxg = ((TextBox) sender).Text;
+			_multiAccountDateBeforeEdit = ((TextBox) sender).Text;
 		}
 
 
@@ -498,7 +498,7 @@ namespace EvviZo
 		/// </summary>
 		/// <param name="sender"></param>
 		/// <param name="e"></param>
-		private void KH(object sender, EventArgs e)
+		private void tbx_multi_account_date_Leave(object sender, EventArgs e)
 		{
 			TextBox tmp = (TextBox) sender;
 			//????????
@@ -512,7 +512,7 @@ namespace EvviZo
 				DialogDefault dialog = new DialogDefault(ks.abmz() + DateAndTime.Today.ToString((string)ks.ydn()) + ks.abnb() + DateAndTime.Today.ToString((string)ks.abgt()) + ks.abnc(), (string)ks.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
 				dialog.ShowDialog(this);
 				tmp.Focus();
-				tmp.Text = kxg;
+				tmp.Text = _multiAccountDateBeforeEdit;
 			}
 		}
 
@@ -554,7 +554,7 @@ namespace EvviZo
 			bool r = false;
 
 			int num = 0;
-			foreach (w.SpecSheetData x in kwn)
+			foreach (w.SpecSheetData x in _specSheets)
 			{
 				if (x.sow == true && x.sor == decimal.Zero)
 				{
