@@ -183,7 +183,7 @@ namespace EvviZo
                 cbx_ignoreregist.Visible = true;
                 return;
             }
-            DataTable table = global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
+            DataTable table = global::EvviZo.My.MyProject.Forms.MDIParentStart._masterDataSet.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
             DataColumn postcodeColumn = table.Columns[(string)global::g.kk.azjs()];
             DataRow row = table.NewRow();
             row[postcodeColumn] = postcode;

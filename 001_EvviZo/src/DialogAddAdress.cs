@@ -19,12 +19,12 @@ namespace EvviZo
         private bool ExistsSamePostCode(string selectInput)
         {
             // 登録済みの住所を検索
-            foreach (DataRow r in global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw.Tables[ZIP_REGIST_ADDRESS].Rows)
+            foreach (DataRow r in global::EvviZo.My.MyProject.Forms.MDIParentStart._masterDataSet.Tables[ZIP_REGIST_ADDRESS].Rows)
             {
                 if (selectInput.Equals(r[(string)global::g.kk.azjs()]))
                     return true;
             }
-            DataRow[] drs = global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw.Tables[ZIP_ALL].Select((string)global::g.kk.bahf() + selectInput?.Replace("'", "''") + (string)global::g.kk.ydw());
+            DataRow[] drs = global::EvviZo.My.MyProject.Forms.MDIParentStart._masterDataSet.Tables[ZIP_ALL].Select((string)global::g.kk.bahf() + selectInput?.Replace("'", "''") + (string)global::g.kk.ydw());
             return drs.Length > 0;
         }
         // 閉じる

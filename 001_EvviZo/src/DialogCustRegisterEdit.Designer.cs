@@ -2605,7 +2605,7 @@ namespace EvviZo
 
         private void c_NumberofLetterVisitCount()
         {
-            DataTable table = global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
+            DataTable table = global::EvviZo.My.MyProject.Forms.MDIParentStart._masterDataSet.Tables[global::w.ac.ZIP_REGIST_ADDRESS];
             DataRow row = table.Rows[this.registered_address_index];
             int count = Conversions.ToInteger(row[(string) global::g.kk.azjg()]);
             count = checked(count + 1);

@@ -2506,7 +2506,7 @@ namespace EvviZo
         private List<string[]> RegisteredAddresses()
         {
             List<string[]> addresses = new List<string[]>();
-            DataSet zip = global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw;
+            DataSet zip = global::EvviZo.My.MyProject.Forms.MDIParentStart._masterDataSet;
             if (zip == null || !zip.Tables.Contains(global::w.ac.ZIP_REGIST_ADDRESS))
             {
                 return addresses;
@@ -2768,7 +2768,7 @@ namespace EvviZo
         // 住所から郵便番号（登録済み住所）
         private void btn_addr_to_postcode_Click(object sender, EventArgs e)
         {
-            DataSet zip = global::EvviZo.My.MyProject.Forms.MDIParentStart.rjw;
+            DataSet zip = global::EvviZo.My.MyProject.Forms.MDIParentStart._masterDataSet;
             if (zip == null || !zip.Tables.Contains(global::w.ac.ZIP_REGIST_ADDRESS) || this.tbx_address1.Text.Trim().Length == 0)
             {
                 return;

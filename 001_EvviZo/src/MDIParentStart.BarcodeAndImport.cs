@@ -30,12 +30,12 @@ namespace EvviZo
                 DataRow[] petRows = null;
 
                 // メモリ上検索 Customer情報
-                rli = new DataTable();
+                _callingHistory = new DataTable();
                 string query = "SELECT * FROM " + global::w.ac.TBL_CUSTDATA + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ";
                 System.Data.SqlClient.SqlDataAdapter customerAdapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.ConnectionString1);
                 try
                 {
-                    customerAdapter.Fill(rli);
+                    customerAdapter.Fill(_callingHistory);
                 }
                 finally
                 {
@@ -46,7 +46,7 @@ namespace EvviZo
                 }
                 log += (string)global::g.kk.adgv();
                 // バーコードは10桁か？
-                DataRow[] customerRows = rli.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
+                DataRow[] customerRows = _callingHistory.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
                 if (customerRows.Length > 0)
                 {
                     log += ":顧客検索:バーコードは10桁" + Constants.vbCrLf;
@@ -90,7 +90,7 @@ namespace EvviZo
                         string part = barcode;
                         while (part.Length >= 6)
                         {
-                            customerRows = rli.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
+                            customerRows = _callingHistory.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
                             if (customerRows.Length > 0)
                             {
                                 string sub1 = Information.IsDBNull(customerRows[0]["I_SUB1_BAR"]) ? "" : Conversions.ToString(customerRows[0]["I_SUB1_BAR"]);
@@ -286,11 +286,11 @@ namespace EvviZo
                 log += ":顧客検索" + Constants.vbCrLf;
 
                 // メモリ上検索
-                rlj = new DataTable();
+                _callingHistory2 = new DataTable();
                 System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_FRIEND + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ", global::w.ac.ConnectionString1);
                 try
                 {
-                    adapter.Fill(rlj);
+                    adapter.Fill(_callingHistory2);
                 }
                 finally
                 {
@@ -301,7 +301,7 @@ namespace EvviZo
                 }
                 log += (string)global::g.kk.adgv();
                 // バーコードは10桁か？
-                DataRow[] rows = rlj.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
+                DataRow[] rows = _callingHistory2.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
                 if (rows.Length > 0)
                 {
                     log += ":顧客検索:バーコードは10桁" + Constants.vbCrLf;
@@ -339,7 +339,7 @@ namespace EvviZo
                         while (part.Length >= 6)
                         {
                             log += ":メモリ上検索で顧客検索:顧客本人or友達:for " + Constants.vbCrLf;
-                            rows = rlj.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
+                            rows = _callingHistory2.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
                             if (rows.Length > 0)
                             {
                                 // 登録ＣＤ
@@ -423,7 +423,7 @@ namespace EvviZo
         #region "設定値チェック"
         private void ExecuteSettingSql()
         {
-            string sql = xdp();
+            string sql = BuildCallHistoryInsertSql();
             if (Operators.CompareString(sql, "", false) != 0)
             {
                 System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
@@ -468,21 +468,21 @@ namespace EvviZo
         // Menu: 来店履歴ボタン
         public void btn_calling_history_Click(object sender, EventArgs e)
         {
-            ц.υ(this, sender, e);
+            FormHelpers.ShowCallingHistory(this, sender, e);
         }
 
         #region "来店履歴画面"
         // 来店履歴画面を閉じた時
         private void OnCallingHistoryClosed(object sender, EventArgs e)
         {
-            if (rlk != null)
+            if (_callingHistoryDialog != null)
             {
-                if (!rlk.IsDisposed)
+                if (!_callingHistoryDialog.IsDisposed)
                 {
-                    rlk.Dispose();
+                    _callingHistoryDialog.Dispose();
                 }
 
-                rlk = null;
+                _callingHistoryDialog = null;
             }
         }
         #endregion
@@ -491,23 +491,23 @@ namespace EvviZo
         // 画面左下の日付時刻ラベルを起動、更新開始
         private void StartClock()
         {
-            if (rll != null)
+            if (_clockTimer != null)
             {
-                rll.Stop();
-                rll.Dispose();
-                rll = null;
+                _clockTimer.Stop();
+                _clockTimer.Dispose();
+                _clockTimer = null;
             }
 
             // タイマー生成
-            rll = new System.Windows.Forms.Timer();
+            _clockTimer = new System.Windows.Forms.Timer();
             // 1000ミリ秒に設定
-            rll.Interval = 1000;
+            _clockTimer.Interval = 1000;
             // イベントを作成
-            rll.Tick += new EventHandler(UpdateClock);
+            _clockTimer.Tick += new EventHandler(UpdateClock);
             // とりあえず呼んでおく
             UpdateClock(null, null);
             // スタート
-            rll.Start();
+            _clockTimer.Start();
         }
 
         // 秒更新
@@ -565,7 +565,7 @@ namespace EvviZo
             }
             try
             {
-                xdk();
+                ImportWorkbookToDatabase();
             }
             catch (Exception)
             {

@@ -104,9 +104,9 @@ namespace EvviZo
 
 			// Keep only trimmed lines of at least 10 characters; shorter ones cannot hold the
 			// fixed-position month, day, hour, minute and the caller field from index 9 onward.
-			for (int i = 0; i <= rkc.Count - 1; i++)
+			for (int i = 0; i <= _callerLines.Count - 1; i++)
 			{
-				str = rkc[i].Trim();
+				str = _callerLines[i].Trim();
 				if (str.Length >= 10)
 				{
 					lstK.Add(str);
@@ -230,7 +230,7 @@ namespace EvviZo
 						{
 							string strArea = "";
 							//区域判定
-							var ra = a(sId, ref strArea);
+							var ra = FindCustomerByBarcode(sId, ref strArea);
 							// Look up by telephone first; when that finds nothing, fall back to
 							// the second lookup, and when both fail store the caller field as the
 							// area.
@@ -420,28 +420,28 @@ namespace EvviZo
 		{
 			var com = (SerialPort)sender;
 			// Reads exactly what is buffered; a line may arrive over several events, so bytes
-			// accumulate in rkz until CR LF ends it.
+			// accumulate in _sendBuffer until CR LF ends it.
 			byte[] b = new byte[com.BytesToRead - 1 + 1];
 			com.Read(b, 0, b.GetLength(0));
 
-			rkz.AddRange(b);
+			_sendBuffer.AddRange(b);
 
 
 			// A message counts as complete only when the buffer ends with CR LF (13, 10) and is
 			// longer than those two bytes.
-			if (rkz.Count > 2 && rkz[rkz.Count - 2] == 13 & rkz[rkz.Count - 1] == 10)
+			if (_sendBuffer.Count > 2 && _sendBuffer[_sendBuffer.Count - 2] == 13 & _sendBuffer[_sendBuffer.Count - 1] == 10)
 			{
-				rla = Encoding.GetEncoding(global::g.kk.adnr()).GetString(rkz.ToArray());
-				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rla);
-				if (rla.StartsWith(global::g.kk.adnv()))
+				_sendText = Encoding.GetEncoding(global::g.kk.adnr()).GetString(_sendBuffer.ToArray());
+				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _sendText);
+				if (_sendText.StartsWith(global::g.kk.adnv()))
 				{
 					// DataReceived runs on a worker thread, so display work is marshalled to the
 					// UI thread.
-					Invoke(new Delegate_DispCalling(this.wm), rla);
+					Invoke(new Delegate_DispCalling(this.wm), _sendText);
 				}
 				// The buffer is cleared after every complete line, whether or not the prefix
 				// matched.
-				rkz.Clear();
+				_sendBuffer.Clear();
 			}
 		}
 
@@ -452,19 +452,19 @@ namespace EvviZo
 			byte[] b = new byte[com.BytesToRead - 1 + 1];
 			com.Read(b, 0, b.GetLength(0));
 
-			rlb.AddRange(b);
+			_lastBuffer.AddRange(b);
 
 
 			// Same framing as port 1, but accepted lines must start with the prefix from adnu().
-			if (rlb.Count > 2 && rlb[rlb.Count - 2] == 13 & rlb[rlb.Count - 1] == 10)
+			if (_lastBuffer.Count > 2 && _lastBuffer[_lastBuffer.Count - 2] == 13 & _lastBuffer[_lastBuffer.Count - 1] == 10)
 			{
-				rlc = Encoding.GetEncoding(global::g.kk.adnr()).GetString(rlb.ToArray());
-				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rlc);
-				if (rlc.StartsWith(global::g.kk.adnu()))
+				_lastTelNo = Encoding.GetEncoding(global::g.kk.adnr()).GetString(_lastBuffer.ToArray());
+				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _lastTelNo);
+				if (_lastTelNo.StartsWith(global::g.kk.adnu()))
 				{
-					Invoke(new Delegate_DispCalling(this.wm), rlc);
+					Invoke(new Delegate_DispCalling(this.wm), _lastTelNo);
 				}
-				rlb.Clear();
+				_lastBuffer.Clear();
 			}
 		}
 
@@ -536,16 +536,16 @@ namespace EvviZo
 		{
 
 			// The timer is created once and reused across calls.
-			if (rle == null)
+			if (_callingTimer == null)
 			{
-				rle = new System.Windows.Forms.Timer();
-				rle.Interval = 400;
-				rle.Tick += this.rmo;
+				_callingTimer = new System.Windows.Forms.Timer();
+				_callingTimer.Interval = 400;
+				_callingTimer.Tick += this.rmo;
 			}
 
 			// A second call while the listener exists does nothing, so the port is bound only
 			// once.
-			if (rlh != null)
+			if (_udpClient != null)
 			{
 				return;
 			}
@@ -554,17 +554,17 @@ namespace EvviZo
 			{
 				sPort = global::w.ClinicSettings.rth();
 				System.Net.IPEndPoint iep = new System.Net.IPEndPoint(System.Net.IPAddress.Any, Conversions.ToInteger(sPort));
-				rlh = new System.Net.Sockets.UdpClient(iep);
-				rlh.BeginReceive(new System.AsyncCallback(this.UdpReceiveCallback), rlh);
+				_udpClient = new System.Net.Sockets.UdpClient(iep);
+				_udpClient.BeginReceive(new System.AsyncCallback(this.UdpReceiveCallback), _udpClient);
 			}
 			catch (SocketException ex)
 			{
 				ProjectData.SetProjectError(ex);
 				SocketException e = ex;
 				string sMes = "";
-				// The rlg error code gets its own message naming the port; any other socket error
+				// The _udpPort error code gets its own message naming the port; any other socket error
 				// shows its code and text.
-				if (e.ErrorCode == rlg)
+				if (e.ErrorCode == _udpPort)
 				{
 					sMes = global::g.kk.adjm();
 					sMes = sMes + global::g.kk.adjn() + sPort;

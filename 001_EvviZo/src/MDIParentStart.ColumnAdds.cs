@@ -342,7 +342,7 @@ namespace EvviZo
         private void rnc(object sender, EventArgs e)
         {
             System.Windows.Forms.Application.Idle -= new EventHandler(rnc);
-            if (rjr != null)
+            if (_externalProcess != null)
             {
                 string originalName = "";
                 var firstFile = new System.IO.FileInfo(w.ac.nj);
@@ -370,9 +370,9 @@ namespace EvviZo
                 while (attempt <= 30);
                 if (!firstFile.Exists)
                 {
-                    rjr.Close();
-                    rjr.Dispose();
-                    rjr = null;
+                    _externalProcess.Close();
+                    _externalProcess.Dispose();
+                    _externalProcess = null;
                 }
                 else
                 {
@@ -400,9 +400,9 @@ namespace EvviZo
                     }
                     while (resultAttempt <= 30);
 
-                    rjr.Close();
-                    rjr.Dispose();
-                    rjr = null;
+                    _externalProcess.Close();
+                    _externalProcess.Dispose();
+                    _externalProcess = null;
                     if (System.IO.File.Exists(w.ac.nk))
                     {
                         var builder = new System.Text.StringBuilder();
@@ -420,7 +420,7 @@ namespace EvviZo
                         }
 
                         text = builder.ToString();
-                        rne(text);
+                        StartUpdateIfNewer(text);
                         this.rlo(text);
                     }
                 }
@@ -475,7 +475,7 @@ namespace EvviZo
                 long days = Microsoft.VisualBasic.DateAndTime.DateDiff(Microsoft.VisualBasic.DateInterval.Day, Microsoft.VisualBasic.CompilerServices.Conversions.ToDate(storedDate), Microsoft.VisualBasic.CompilerServices.Conversions.ToDate(dateText), Microsoft.VisualBasic.FirstDayOfWeek.Sunday, Microsoft.VisualBasic.FirstWeekOfYear.Jan1);
                 if (days > 0L)
                 {
-                    this.rnd(text);
+                    this.StoreNewsTerm(text);
                     w.EtcFunction.SetRegValue(g.kk.zac(), w.ac.w5, dateText);
                     result = true;
                 }
@@ -490,7 +490,7 @@ namespace EvviZo
             }
             else
             {
-                this.rnd(text);
+                this.StoreNewsTerm(text);
                 w.EtcFunction.SetRegValue(g.kk.zac(), w.ac.w5, dateText);
                 result = true;
             }

@@ -258,12 +258,12 @@ namespace EvviZo
         /// </summary>
         private void h2()
         {
-            // Whole days from the date in rlm to today. A date still in the future gives a
+            // Whole days from the date in NdConfigName to today. A date still in the future gives a
             // negative count, so nothing runs before that day. For example, a date 10 days ahead
             // gives -10 and the method returns; on the date itself the count is 0 and the
             // migration proceeds.
             long lw = DateAndTime.DateDiff(DateInterval.Day,
-                Conversions.ToDate(MDIParentStart.rlm), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
+                Conversions.ToDate(MDIParentStart.NdConfigName), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
             if (lw < 0L)
                 return;
             // Same check sequence as hE, applied to ac.nz.

@@ -213,20 +213,20 @@ namespace EvviZo
             string custNo = fullKarteNo.Split(separators)[0];
             m_cust_no_selected = custNo;
             wa(custNo);
-            wu(custNo);
+            RoleInfoCreate(custNo);
             int first = 0;
-            int last = checked(rjl.Count - 1);
+            int last = checked(_sessionEntries.Count - 1);
             int index = first;
             for (; index <= last; index = checked(index + 1))
             {
-                if (Operators.CompareString(rjl[index].aao, karteNo, false) == 0)
+                if (Operators.CompareString(_sessionEntries[index].aao, karteNo, false) == 0)
                 {
-                    rjm = rjl[index];
+                    _currentEntry = _sessionEntries[index];
                     break;
                 }
             }
 
-            EtcFunction.c(rjm.w);
+            EtcFunction.c(_currentEntry.w);
         }
 
         private void wa(string custNo)
@@ -240,77 +240,77 @@ namespace EvviZo
             }
 
             DataRow row = table.Select(g.kk.adtv() + EscapeSqlLiteral(custNo) + g.kk.ydw())[0];
-            rjk.me = Conversions.ToInteger(row[(string)g.kk.aduu()].ToString());
-            rjk.w = Conversions.ToInteger(row[(string)g.kk.abrv()].ToString());
-            rjk.mf = row[(string)g.kk.aauf()].ToString();
-            rjk.mg = row[(string)g.kk.abfh()].ToString();
-            rjk.x = (!Information.IsDBNull(row[(string)g.kk.zqk()])) ? row[(string)g.kk.zqk()].ToString() : "";
-            rjk.mh = (!Information.IsDBNull(row[(string)g.kk.zql()])) ? row[(string)g.kk.zql()].ToString() : "";
-            rjk.g = (!Information.IsDBNull(row[(string)g.kk.aaug()])) ? row[(string)g.kk.aaug()].ToString() : "";
-            rjk.c = (!Information.IsDBNull(row[(string)g.kk.aauh()])) ? row[(string)g.kk.aauh()].ToString() : "";
-            rjk.F = (!Information.IsDBNull(row[(string)g.kk.abdm()])) ? row[(string)g.kk.abdm()].ToString().Replace((string)g.kk.xtr(), "") : "";
-            rjk.b = (!Information.IsDBNull(row[(string)g.kk.aaui()])) ? row[(string)g.kk.aaui()].ToString() : "";
-            rjk.Q = (!Information.IsDBNull(row[(string)g.kk.aauj()])) ? row[(string)g.kk.aauj()].ToString() : "";
-            rjk.mi = (!Information.IsDBNull(row[(string)g.kk.aauk()])) ? row[(string)g.kk.aauk()].ToString() : "";
-            rjk.W = (!Information.IsDBNull(row[(string)g.kk.aduv()])) ? row[(string)g.kk.aduv()].ToString() : "";
-            rjk.h = (!Information.IsDBNull(row[(string)g.kk.adie()])) ? row[(string)g.kk.adie()].ToString() : "";
-            rjk.e = (!Information.IsDBNull(row[(string)g.kk.aaul()])) ? row[(string)g.kk.aaul()].ToString() : "";
-            rjk.mj = (!Information.IsDBNull(row[(string)g.kk.aduw()])) ? row[(string)g.kk.aduw()].ToString() : "";
-            rjk.v = (!Information.IsDBNull(row[(string)g.kk.adif()])) ? row[(string)g.kk.adif()].ToString() : "";
-            rjk.G = (!Information.IsDBNull(row[(string)g.kk.aaum()])) ? row[(string)g.kk.aaum()].ToString() : "";
-            rjk.H = (!Information.IsDBNull(row[(string)g.kk.adux()])) ? row[(string)g.kk.adux()].ToString() : "";
-            rjk.r = (!Information.IsDBNull(row[(string)g.kk.adig()])) ? row[(string)g.kk.adig()].ToString() : "";
-            rjk.z = (!Information.IsDBNull(row[(string)g.kk.aaun()])) ? row[(string)g.kk.aaun()].ToString() : "";
-            rjk.q = (!Information.IsDBNull(row[(string)g.kk.aduy()])) ? row[(string)g.kk.aduy()].ToString() : "";
-            rjk.K = (!Information.IsDBNull(row[(string)g.kk.adih()])) ? row[(string)g.kk.adih()].ToString() : "";
-            rjk.mk = (!Information.IsDBNull(row[(string)g.kk.aduz()])) ? Conversions.ToDecimal(row[(string)g.kk.aduz()].ToString()) : 0m;
-            rjk.ml = (!Information.IsDBNull(row[(string)g.kk.adva()])) ? Conversions.ToDecimal(row[(string)g.kk.adva()].ToString()) : 0m;
-            rjk.s = (!Information.IsDBNull(row[(string)g.kk.advb()])) ? row[(string)g.kk.advb()].ToString() : "";
-            rjk.d = (!Information.IsDBNull(row[(string)g.kk.advc()])) ? row[(string)g.kk.advc()].ToString() : "";
-            rjk.y = (!Information.IsDBNull(row[(string)g.kk.advd()])) ? row[(string)g.kk.advd()].ToString() : "";
-            rjk.mn = (!Information.IsDBNull(row[(string)g.kk.adve()])) ? row[(string)g.kk.adve()].ToString() : "";
-            rjk.t = (!Information.IsDBNull(row[(string)g.kk.advf()])) ? row[(string)g.kk.advf()].ToString() : "";
-            rjk.M = (!Information.IsDBNull(row[(string)g.kk.advg()])) ? row[(string)g.kk.advg()].ToString() : "";
-            rjk.mo = (!Information.IsDBNull(row[(string)g.kk.advh()])) ? Conversions.ToBoolean(row[(string)g.kk.advh()].ToString()) : false;
-            rjk.mp = (!Information.IsDBNull(row[(string)g.kk.advi()])) ? Conversions.ToBoolean(row[(string)g.kk.advi()].ToString()) : false;
-            rjk.mq = (!Information.IsDBNull(row[(string)g.kk.advj()])) ? Conversions.ToDecimal(row[(string)g.kk.advj()].ToString()) : 0m;
-            rjk.E = (!Information.IsDBNull(row[(string)g.kk.aatn()])) ? row[(string)g.kk.aatn()].ToString() : "";
+            _session.me = Conversions.ToInteger(row[(string)g.kk.aduu()].ToString());
+            _session.w = Conversions.ToInteger(row[(string)g.kk.abrv()].ToString());
+            _session.mf = row[(string)g.kk.aauf()].ToString();
+            _session.mg = row[(string)g.kk.abfh()].ToString();
+            _session.x = (!Information.IsDBNull(row[(string)g.kk.zqk()])) ? row[(string)g.kk.zqk()].ToString() : "";
+            _session.mh = (!Information.IsDBNull(row[(string)g.kk.zql()])) ? row[(string)g.kk.zql()].ToString() : "";
+            _session.g = (!Information.IsDBNull(row[(string)g.kk.aaug()])) ? row[(string)g.kk.aaug()].ToString() : "";
+            _session.c = (!Information.IsDBNull(row[(string)g.kk.aauh()])) ? row[(string)g.kk.aauh()].ToString() : "";
+            _session.F = (!Information.IsDBNull(row[(string)g.kk.abdm()])) ? row[(string)g.kk.abdm()].ToString().Replace((string)g.kk.xtr(), "") : "";
+            _session.b = (!Information.IsDBNull(row[(string)g.kk.aaui()])) ? row[(string)g.kk.aaui()].ToString() : "";
+            _session.Q = (!Information.IsDBNull(row[(string)g.kk.aauj()])) ? row[(string)g.kk.aauj()].ToString() : "";
+            _session.mi = (!Information.IsDBNull(row[(string)g.kk.aauk()])) ? row[(string)g.kk.aauk()].ToString() : "";
+            _session.W = (!Information.IsDBNull(row[(string)g.kk.aduv()])) ? row[(string)g.kk.aduv()].ToString() : "";
+            _session.h = (!Information.IsDBNull(row[(string)g.kk.adie()])) ? row[(string)g.kk.adie()].ToString() : "";
+            _session.e = (!Information.IsDBNull(row[(string)g.kk.aaul()])) ? row[(string)g.kk.aaul()].ToString() : "";
+            _session.mj = (!Information.IsDBNull(row[(string)g.kk.aduw()])) ? row[(string)g.kk.aduw()].ToString() : "";
+            _session.v = (!Information.IsDBNull(row[(string)g.kk.adif()])) ? row[(string)g.kk.adif()].ToString() : "";
+            _session.G = (!Information.IsDBNull(row[(string)g.kk.aaum()])) ? row[(string)g.kk.aaum()].ToString() : "";
+            _session.H = (!Information.IsDBNull(row[(string)g.kk.adux()])) ? row[(string)g.kk.adux()].ToString() : "";
+            _session.r = (!Information.IsDBNull(row[(string)g.kk.adig()])) ? row[(string)g.kk.adig()].ToString() : "";
+            _session.z = (!Information.IsDBNull(row[(string)g.kk.aaun()])) ? row[(string)g.kk.aaun()].ToString() : "";
+            _session.q = (!Information.IsDBNull(row[(string)g.kk.aduy()])) ? row[(string)g.kk.aduy()].ToString() : "";
+            _session.K = (!Information.IsDBNull(row[(string)g.kk.adih()])) ? row[(string)g.kk.adih()].ToString() : "";
+            _session.mk = (!Information.IsDBNull(row[(string)g.kk.aduz()])) ? Conversions.ToDecimal(row[(string)g.kk.aduz()].ToString()) : 0m;
+            _session.ml = (!Information.IsDBNull(row[(string)g.kk.adva()])) ? Conversions.ToDecimal(row[(string)g.kk.adva()].ToString()) : 0m;
+            _session.s = (!Information.IsDBNull(row[(string)g.kk.advb()])) ? row[(string)g.kk.advb()].ToString() : "";
+            _session.d = (!Information.IsDBNull(row[(string)g.kk.advc()])) ? row[(string)g.kk.advc()].ToString() : "";
+            _session.y = (!Information.IsDBNull(row[(string)g.kk.advd()])) ? row[(string)g.kk.advd()].ToString() : "";
+            _session.mn = (!Information.IsDBNull(row[(string)g.kk.adve()])) ? row[(string)g.kk.adve()].ToString() : "";
+            _session.t = (!Information.IsDBNull(row[(string)g.kk.advf()])) ? row[(string)g.kk.advf()].ToString() : "";
+            _session.M = (!Information.IsDBNull(row[(string)g.kk.advg()])) ? row[(string)g.kk.advg()].ToString() : "";
+            _session.mo = (!Information.IsDBNull(row[(string)g.kk.advh()])) ? Conversions.ToBoolean(row[(string)g.kk.advh()].ToString()) : false;
+            _session.mp = (!Information.IsDBNull(row[(string)g.kk.advi()])) ? Conversions.ToBoolean(row[(string)g.kk.advi()].ToString()) : false;
+            _session.mq = (!Information.IsDBNull(row[(string)g.kk.advj()])) ? Conversions.ToDecimal(row[(string)g.kk.advj()].ToString()) : 0m;
+            _session.E = (!Information.IsDBNull(row[(string)g.kk.aatn()])) ? row[(string)g.kk.aatn()].ToString() : "";
             if (row.Table.Columns.Contains((string)g.kk.acpi()))
             {
-                rjk.S = (!Information.IsDBNull(row[(string)g.kk.acpi()])) ? Conversions.ToString(row[(string)g.kk.acpi()]) : "";
-                rjk.mr = (!Information.IsDBNull(row[(string)g.kk.acpk()])) ? Conversions.ToString(row[(string)g.kk.acpk()]) : "";
-                rjk.X = (!Information.IsDBNull(row[(string)g.kk.acpm()])) ? Conversions.ToString(row[(string)g.kk.acpm()]) : "";
-                rjk.N = (!Information.IsDBNull(row[(string)g.kk.acpo()])) ? Conversions.ToString(row[(string)g.kk.acpo()]) : "";
+                _session.S = (!Information.IsDBNull(row[(string)g.kk.acpi()])) ? Conversions.ToString(row[(string)g.kk.acpi()]) : "";
+                _session.mr = (!Information.IsDBNull(row[(string)g.kk.acpk()])) ? Conversions.ToString(row[(string)g.kk.acpk()]) : "";
+                _session.X = (!Information.IsDBNull(row[(string)g.kk.acpm()])) ? Conversions.ToString(row[(string)g.kk.acpm()]) : "";
+                _session.N = (!Information.IsDBNull(row[(string)g.kk.acpo()])) ? Conversions.ToString(row[(string)g.kk.acpo()]) : "";
             }
             else
             {
-                rjk.S = "";
-                rjk.mr = "";
-                rjk.X = "";
-                rjk.N = "";
+                _session.S = "";
+                _session.mr = "";
+                _session.X = "";
+                _session.N = "";
             }
 
             if (row.Table.Columns.Contains((string)g.kk.aban()))
             {
-                rjk.j = (!Information.IsDBNull(row[(string)g.kk.aban()])) ? Conversions.ToString(row[(string)g.kk.aban()]) : "";
+                _session.j = (!Information.IsDBNull(row[(string)g.kk.aban()])) ? Conversions.ToString(row[(string)g.kk.aban()]) : "";
             }
             else
             {
-                rjk.j = "";
+                _session.j = "";
             }
 
-            rjk.mt = (!Information.IsDBNull(row[(string)g.kk.adim()])) ? Conversions.ToString(row[(string)g.kk.adim()]) : "";
-            rjk.mu = (!Information.IsDBNull(row[(string)g.kk.advk()])) ? Conversions.ToString(row[(string)g.kk.advk()]) : "";
-            rjk.J = (!Information.IsDBNull(row[(string)g.kk.adii()])) ? Conversions.ToString(row[(string)g.kk.adii()]) : "";
-            rjk.V = (!Information.IsDBNull(row[(string)g.kk.adin()])) ? Conversions.ToString(row[(string)g.kk.adin()]) : "";
-            rjk.D = (!Information.IsDBNull(row[(string)g.kk.advl()])) ? Conversions.ToString(row[(string)g.kk.advl()]) : "";
-            rjk.R = (!Information.IsDBNull(row[(string)g.kk.adij()])) ? Conversions.ToString(row[(string)g.kk.adij()]) : "";
-            rjk.mv = (!Information.IsDBNull(row[(string)g.kk.adio()])) ? Conversions.ToString(row[(string)g.kk.adio()]) : "";
-            rjk.T = (!Information.IsDBNull(row[(string)g.kk.advm()])) ? Conversions.ToString(row[(string)g.kk.advm()]) : "";
-            rjk.O = (!Information.IsDBNull(row[(string)g.kk.adik()])) ? Conversions.ToString(row[(string)g.kk.adik()]) : "";
-            rjk.L = (!Information.IsDBNull(row[(string)g.kk.adip()])) ? Conversions.ToString(row[(string)g.kk.adip()]) : "";
-            rjk.B = (!Information.IsDBNull(row[(string)g.kk.advn()])) ? Conversions.ToString(row[(string)g.kk.advn()]) : "";
-            rjk.U = (!Information.IsDBNull(row[(string)g.kk.adil()])) ? Conversions.ToString(row[(string)g.kk.adil()]) : "";
+            _session.mt = (!Information.IsDBNull(row[(string)g.kk.adim()])) ? Conversions.ToString(row[(string)g.kk.adim()]) : "";
+            _session.mu = (!Information.IsDBNull(row[(string)g.kk.advk()])) ? Conversions.ToString(row[(string)g.kk.advk()]) : "";
+            _session.J = (!Information.IsDBNull(row[(string)g.kk.adii()])) ? Conversions.ToString(row[(string)g.kk.adii()]) : "";
+            _session.V = (!Information.IsDBNull(row[(string)g.kk.adin()])) ? Conversions.ToString(row[(string)g.kk.adin()]) : "";
+            _session.D = (!Information.IsDBNull(row[(string)g.kk.advl()])) ? Conversions.ToString(row[(string)g.kk.advl()]) : "";
+            _session.R = (!Information.IsDBNull(row[(string)g.kk.adij()])) ? Conversions.ToString(row[(string)g.kk.adij()]) : "";
+            _session.mv = (!Information.IsDBNull(row[(string)g.kk.adio()])) ? Conversions.ToString(row[(string)g.kk.adio()]) : "";
+            _session.T = (!Information.IsDBNull(row[(string)g.kk.advm()])) ? Conversions.ToString(row[(string)g.kk.advm()]) : "";
+            _session.O = (!Information.IsDBNull(row[(string)g.kk.adik()])) ? Conversions.ToString(row[(string)g.kk.adik()]) : "";
+            _session.L = (!Information.IsDBNull(row[(string)g.kk.adip()])) ? Conversions.ToString(row[(string)g.kk.adip()]) : "";
+            _session.B = (!Information.IsDBNull(row[(string)g.kk.advn()])) ? Conversions.ToString(row[(string)g.kk.advn()]) : "";
+            _session.U = (!Information.IsDBNull(row[(string)g.kk.adil()])) ? Conversions.ToString(row[(string)g.kk.adil()]) : "";
         }
     }
 }

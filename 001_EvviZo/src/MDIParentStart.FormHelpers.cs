@@ -226,13 +226,13 @@ namespace EvviZo
 				}
 				// Saves the splash text so it can be put back once the loop ends. If a row fails,
 				// the text is not restored.
-				string ActivateForm = rju.w.Text;
+				string ActivateForm = Splash.w.Text;
 				int index = 0;
 				int num = checked(table.Rows.Count - 1);
 				int index1 = index;
 				while (index1 <= num)
 				{
-					SplashScreen1 splash = rju;
+					SplashScreen1 splash = Splash;
 					string[] ExtraData = new string[5];
 					ExtraData[0] = kk.abqm();
 					// Progress counts from 1, so the last row shows "count of count". An empty
@@ -254,7 +254,7 @@ namespace EvviZo
 					command.ExecuteNonQuery();
 					checked { ++index1; }
 				}
-				rju.ruk(ActivateForm);
+				Splash.ruk(ActivateForm);
 			}
 			catch (Exception ex)
 			{
@@ -304,7 +304,7 @@ namespace EvviZo
 			if (ClinicSettings.xjk())
 			{
 				EtcFunction.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
-				rju.AddLog(kk.abpz());
+				Splash.AddLog(kk.abpz());
 				// ClinicSettings.I() runs before the guarded call, so it is not covered by the message box
 				// below.
 				ClinicSettings.I();
@@ -330,7 +330,7 @@ namespace EvviZo
 		{
 			internal static FormHome GetHome(MDIParentStart form)
 			{
-				return form.riu;
+				return form._childFormHome;
 			}
 
 			/// <summary>
@@ -341,68 +341,68 @@ namespace EvviZo
 			/// </summary>
 			internal static void SetHome(MDIParentStart form, FormHome value)
 			{
-				FormHome.FormHidingEventHandler hidingHandler = new FormHome.FormHidingEventHandler(form.rlt);
-				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.B);
-				if (form.riu != null)
+				FormHome.FormHidingEventHandler hidingHandler = new FormHome.FormHidingEventHandler(form.RefreshWithHomeOnTop);
+				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.ChildForm_FormClosing);
+				if (form._childFormHome != null)
 				{
-					form.riu.FormHiding -= hidingHandler;
-					form.riu.FormClosing -= closingHandler;
+					form._childFormHome.FormHiding -= hidingHandler;
+					form._childFormHome.FormClosing -= closingHandler;
 				}
-				form.riu = value;
-				if (form.riu != null)
+				form._childFormHome = value;
+				if (form._childFormHome != null)
 				{
-					form.riu.FormHiding += hidingHandler;
-					form.riu.FormClosing += closingHandler;
+					form._childFormHome.FormHiding += hidingHandler;
+					form._childFormHome.FormClosing += closingHandler;
 				}
 			}
 
 			internal static FormCustInfo GetCustInfo(MDIParentStart form)
 			{
-				return form.riv;
+				return form._childFormCustInfo;
 			}
 
 			internal static void SetCustInfo(MDIParentStart form, FormCustInfo value)
 			{
-				FormCustInfo.FormHidingEventHandler hidingHandler = new FormCustInfo.FormHidingEventHandler(form.rlw);
-				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.rlv);
-				if (form.riv != null)
+				FormCustInfo.FormHidingEventHandler hidingHandler = new FormCustInfo.FormHidingEventHandler(form.RefreshWithCustInfoOnTop);
+				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.ChildForm_FormClosing2);
+				if (form._childFormCustInfo != null)
 				{
-					form.riv.FormHiding -= hidingHandler;
-					form.riv.FormClosing -= closingHandler;
+					form._childFormCustInfo.FormHiding -= hidingHandler;
+					form._childFormCustInfo.FormClosing -= closingHandler;
 				}
-				form.riv = value;
-				if (form.riv != null)
+				form._childFormCustInfo = value;
+				if (form._childFormCustInfo != null)
 				{
-					form.riv.FormHiding += hidingHandler;
-					form.riv.FormClosing += closingHandler;
+					form._childFormCustInfo.FormHiding += hidingHandler;
+					form._childFormCustInfo.FormClosing += closingHandler;
 				}
 			}
 
 			internal static FormSearch GetSearch(MDIParentStart form)
 			{
-				return form.riw;
+				return form._childFormSearch;
 			}
 
 			internal static void SetSearch(MDIParentStart form, FormSearch value)
 			{
-				FormSearch.FormHidingEventHandler hidingHandler = new FormSearch.FormHidingEventHandler(form.rlu);
-				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.U);
-				if (form.riw != null)
+				FormSearch.FormHidingEventHandler hidingHandler = new FormSearch.FormHidingEventHandler(form.RefreshAfterSearch);
+				FormClosingEventHandler closingHandler = new FormClosingEventHandler(form.ChildForm_FormClosing2);
+				if (form._childFormSearch != null)
 				{
-					form.riw.FormHiding -= hidingHandler;
-					form.riw.FormClosing -= closingHandler;
+					form._childFormSearch.FormHiding -= hidingHandler;
+					form._childFormSearch.FormClosing -= closingHandler;
 				}
-				form.riw = value;
-				if (form.riw != null)
+				form._childFormSearch = value;
+				if (form._childFormSearch != null)
 				{
-					form.riw.FormHiding += hidingHandler;
-					form.riw.FormClosing += closingHandler;
+					form._childFormSearch.FormHiding += hidingHandler;
+					form._childFormSearch.FormClosing += closingHandler;
 				}
 			}
 
 			internal static FormAccount GetAccount(MDIParentStart form)
 			{
-				return form.riy;
+				return form._childFormAccount;
 			}
 
 			/// <summary>
@@ -411,231 +411,231 @@ namespace EvviZo
 			/// </summary>
 			internal static void SetAccount(MDIParentStart form, FormAccount value)
 			{
-				FormAccount.FormHidingEventHandler hidingHandler = new FormAccount.FormHidingEventHandler(form.rly);
-				if (form.riy != null)
+				FormAccount.FormHidingEventHandler hidingHandler = new FormAccount.FormHidingEventHandler(form.ChildForm_Changed1);
+				if (form._childFormAccount != null)
 				{
-					form.riy.FormHiding -= hidingHandler;
+					form._childFormAccount.FormHiding -= hidingHandler;
 				}
-				form.riy = value;
-				if (form.riy != null)
+				form._childFormAccount = value;
+				if (form._childFormAccount != null)
 				{
-					form.riy.FormHiding += hidingHandler;
+					form._childFormAccount.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormConsultHistory GetConsultHistory(MDIParentStart form)
 			{
-				return form.riz;
+				return form._childFormConsultHistory;
 			}
 
 			internal static void SetConsultHistory(MDIParentStart form, FormConsultHistory value)
 			{
-				FormConsultHistory.FormHidingEventHandler hidingHandler = new FormConsultHistory.FormHidingEventHandler(form.rlx);
-				if (form.riz != null)
+				FormConsultHistory.FormHidingEventHandler hidingHandler = new FormConsultHistory.FormHidingEventHandler(form.RefreshWithConsultHistoryOnTop);
+				if (form._childFormConsultHistory != null)
 				{
-					form.riz.FormHiding -= hidingHandler;
+					form._childFormConsultHistory.FormHiding -= hidingHandler;
 				}
-				form.riz = value;
-				if (form.riz != null)
+				form._childFormConsultHistory = value;
+				if (form._childFormConsultHistory != null)
 				{
-					form.riz.FormHiding += hidingHandler;
+					form._childFormConsultHistory.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormReserve GetReserve(MDIParentStart form)
 			{
-				return form.rja;
+				return form._childFormReserve;
 			}
 
 			internal static void SetReserve(MDIParentStart form, FormReserve value)
 			{
-				FormReserve.FormHidingEventHandler hidingHandler = new FormReserve.FormHidingEventHandler(form.rma);
-				if (form.rja != null)
+				FormReserve.FormHidingEventHandler hidingHandler = new FormReserve.FormHidingEventHandler(form.RefreshWithReserveOnTop);
+				if (form._childFormReserve != null)
 				{
-					form.rja.FormHiding -= hidingHandler;
+					form._childFormReserve.FormHiding -= hidingHandler;
 				}
-				form.rja = value;
-				if (form.rja != null)
+				form._childFormReserve = value;
+				if (form._childFormReserve != null)
 				{
-					form.rja.FormHiding += hidingHandler;
+					form._childFormReserve.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormSales GetSales(MDIParentStart form)
 			{
-				return form.rjb;
+				return form._childFormSales;
 			}
 
 			internal static void SetSales(MDIParentStart form, FormSales value)
 			{
-				FormSales.FormHidingEventHandler hidingHandler = new FormSales.FormHidingEventHandler(form.rmb);
-				if (form.rjb != null)
+				FormSales.FormHidingEventHandler hidingHandler = new FormSales.FormHidingEventHandler(form.RefreshWithSalesOnTop);
+				if (form._childFormSales != null)
 				{
-					form.rjb.FormHiding -= hidingHandler;
+					form._childFormSales.FormHiding -= hidingHandler;
 				}
-				form.rjb = value;
-				if (form.rjb != null)
+				form._childFormSales = value;
+				if (form._childFormSales != null)
 				{
-					form.rjb.FormHiding += hidingHandler;
+					form._childFormSales.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormSpreadsheet GetSpreadsheet(MDIParentStart form)
 			{
-				return form.rjc;
+				return form._childFormSpreadSheet;
 			}
 
 			internal static void SetSpreadsheet(MDIParentStart form, FormSpreadsheet value)
 			{
-				FormSpreadsheet.FormHidingEventHandler hidingHandler = new FormSpreadsheet.FormHidingEventHandler(form.rmc);
-				if (form.rjc != null)
+				FormSpreadsheet.FormHidingEventHandler hidingHandler = new FormSpreadsheet.FormHidingEventHandler(form.RefreshWithSpreadSheetOnTop);
+				if (form._childFormSpreadSheet != null)
 				{
-					form.rjc.FormHiding -= hidingHandler;
+					form._childFormSpreadSheet.FormHiding -= hidingHandler;
 				}
-				form.rjc = value;
-				if (form.rjc != null)
+				form._childFormSpreadSheet = value;
+				if (form._childFormSpreadSheet != null)
 				{
-					form.rjc.FormHiding += hidingHandler;
+					form._childFormSpreadSheet.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormInsRezept GetInsRezept(MDIParentStart form)
 			{
-				return form.rjd;
+				return form._childFormInsRezept;
 			}
 
 			internal static void SetInsRezept(MDIParentStart form, FormInsRezept value)
 			{
-				FormInsRezept.FormHidingEventHandler hidingHandler = new FormInsRezept.FormHidingEventHandler(form.rmd);
-				if (form.rjd != null)
+				FormInsRezept.FormHidingEventHandler hidingHandler = new FormInsRezept.FormHidingEventHandler(form.RefreshWithInsRezeptOnTop);
+				if (form._childFormInsRezept != null)
 				{
-					form.rjd.FormHiding -= hidingHandler;
+					form._childFormInsRezept.FormHiding -= hidingHandler;
 				}
-				form.rjd = value;
-				if (form.rjd != null)
+				form._childFormInsRezept = value;
+				if (form._childFormInsRezept != null)
 				{
-					form.rjd.FormHiding += hidingHandler;
+					form._childFormInsRezept.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormDM GetDM(MDIParentStart form)
 			{
-				return form.rje;
+				return form._childFormDM;
 			}
 
 			internal static void SetDM(MDIParentStart form, FormDM value)
 			{
-				FormDM.FormHidingEventHandler hidingHandler = new FormDM.FormHidingEventHandler(form.rmi);
-				if (form.rje != null)
+				FormDM.FormHidingEventHandler hidingHandler = new FormDM.FormHidingEventHandler(form.ChildForm_Changed3);
+				if (form._childFormDM != null)
 				{
-					form.rje.FormHiding -= hidingHandler;
+					form._childFormDM.FormHiding -= hidingHandler;
 				}
-				form.rje = value;
-				if (form.rje != null)
+				form._childFormDM = value;
+				if (form._childFormDM != null)
 				{
-					form.rje.FormHiding += hidingHandler;
+					form._childFormDM.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormSpecList GetSpecList(MDIParentStart form)
 			{
-				return form.rjf;
+				return form._childFormSpecList;
 			}
 
 			internal static void SetSpecList(MDIParentStart form, FormSpecList value)
 			{
-				FormSpecList.FormHidingEventHandler hidingHandler = new FormSpecList.FormHidingEventHandler(form.rlz);
-				if (form.rjf != null)
+				FormSpecList.FormHidingEventHandler hidingHandler = new FormSpecList.FormHidingEventHandler(form.ChildForm_Changed2);
+				if (form._childFormSpecList != null)
 				{
-					form.rjf.FormHiding -= hidingHandler;
+					form._childFormSpecList.FormHiding -= hidingHandler;
 				}
-				form.rjf = value;
-				if (form.rjf != null)
+				form._childFormSpecList = value;
+				if (form._childFormSpecList != null)
 				{
-					form.rjf.FormHiding += hidingHandler;
+					form._childFormSpecList.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormBizVisitCount GetBizVisitCount(MDIParentStart form)
 			{
-				return form.rjg;
+				return form._childFormBizVisitCount;
 			}
 
 			internal static void SetBizVisitCount(MDIParentStart form, FormBizVisitCount value)
 			{
-				FormBizVisitCount.FormHidingEventHandler hidingHandler = new FormBizVisitCount.FormHidingEventHandler(form.rme);
-				if (form.rjg != null)
+				FormBizVisitCount.FormHidingEventHandler hidingHandler = new FormBizVisitCount.FormHidingEventHandler(form.RefreshWithBizVisitCountOnTop);
+				if (form._childFormBizVisitCount != null)
 				{
-					form.rjg.FormHiding -= hidingHandler;
+					form._childFormBizVisitCount.FormHiding -= hidingHandler;
 				}
-				form.rjg = value;
-				if (form.rjg != null)
+				form._childFormBizVisitCount = value;
+				if (form._childFormBizVisitCount != null)
 				{
-					form.rjg.FormHiding += hidingHandler;
+					form._childFormBizVisitCount.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormBizCustDataByRyokinNo GetBizCustDataByRyokinNo(MDIParentStart form)
 			{
-				return form.rjh;
+				return form._childFormBizCustDataByRyokinNo;
 			}
 
 			internal static void SetBizCustDataByRyokinNo(MDIParentStart form, FormBizCustDataByRyokinNo value)
 			{
-				FormBizCustDataByRyokinNo.FormHidingEventHandler hidingHandler = new FormBizCustDataByRyokinNo.FormHidingEventHandler(form.rmf);
-				if (form.rjh != null)
+				FormBizCustDataByRyokinNo.FormHidingEventHandler hidingHandler = new FormBizCustDataByRyokinNo.FormHidingEventHandler(form.RefreshWithBizVisitCountOnTop2);
+				if (form._childFormBizCustDataByRyokinNo != null)
 				{
-					form.rjh.FormHiding -= hidingHandler;
+					form._childFormBizCustDataByRyokinNo.FormHiding -= hidingHandler;
 				}
-				form.rjh = value;
-				if (form.rjh != null)
+				form._childFormBizCustDataByRyokinNo = value;
+				if (form._childFormBizCustDataByRyokinNo != null)
 				{
-					form.rjh.FormHiding += hidingHandler;
+					form._childFormBizCustDataByRyokinNo.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static FormBizByMonth GetBizByMonth(MDIParentStart form)
 			{
-				return form.rji;
+				return form._childFormBizByItemByMonth;
 			}
 
 			internal static void SetBizByMonth(MDIParentStart form, FormBizByMonth value)
 			{
-				FormBizByMonth.FormHidingEventHandler hidingHandler = new FormBizByMonth.FormHidingEventHandler(form.rmg);
-				if (form.rji != null)
+				FormBizByMonth.FormHidingEventHandler hidingHandler = new FormBizByMonth.FormHidingEventHandler(form.RefreshWithBizByItemByMonthOnTop);
+				if (form._childFormBizByItemByMonth != null)
 				{
-					form.rji.FormHiding -= hidingHandler;
+					form._childFormBizByItemByMonth.FormHiding -= hidingHandler;
 				}
-				form.rji = value;
-				if (form.rji != null)
+				form._childFormBizByItemByMonth = value;
+				if (form._childFormBizByItemByMonth != null)
 				{
-					form.rji.FormHiding += hidingHandler;
+					form._childFormBizByItemByMonth.FormHiding += hidingHandler;
 				}
 			}
 
 			internal static bool GetOptionFlag(MDIParentStart form)
 			{
-				return form.riq;
+				return form._isServer;
 			}
 
 			internal static string GetOptionText(MDIParentStart form)
 			{
-				return form.rir;
+				return form._version;
 			}
 
 			internal static bool IsNotLocked(MDIParentStart form)
 			{
-				return !form.rjj;
+				return !form._isStarted;
 			}
 
 			internal static string GetStatusText(MDIParentStart form)
 			{
-				return form.rjp;
+				return form._lastMessage;
 			}
 
 			internal static float GetScale()
 			{
-				return MDIParentStart.ril;
+				return MDIParentStart._appSize;
 			}
 
 			/// <summary>
@@ -644,52 +644,52 @@ namespace EvviZo
 			/// </summary>
 			internal static void ReleaseDevices(MDIParentStart form)
 			{
-				if (form.rjy != null && form.rjy.IsOpen)
+				if (form._displayPort != null && form._displayPort.IsOpen)
 				{
 					string terminal = ClinicSettings.S();
 					if (Operators.CompareString(terminal, ac.ALOHA, false) == 0)
 					{
-						form.rkr.Clear();
-						form.rks = "";
-						form.rkv.Clear();
-						form.rkw = "";
+						form._line1Buffer.Clear();
+						form._line1TelNo = "";
+						form._line2Buffer.Clear();
+						form._line2TelNo = "";
 					}
 					else if (Operators.CompareString(terminal, ac.TA_NTT, false) == 0 || Operators.CompareString(terminal, ac.TA_ATERM, false) == 0)
 					{
-						form.rkz.Clear();
-						form.rla = "";
+						form._sendBuffer.Clear();
+						form._sendText = "";
 						// Each reset string comes from a date format pattern and is encoded with
 						// the kk.adnr() encoding. Literal parts of the pattern are written as they
 						// are.
 						byte[] firstBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.advz()));
-						form.rjy.Write(firstBytes, 0, firstBytes.Length);
+						form._displayPort.Write(firstBytes, 0, firstBytes.Length);
 						byte[] secondBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwa()));
-						form.rjy.Write(secondBytes, 0, secondBytes.Length);
+						form._displayPort.Write(secondBytes, 0, secondBytes.Length);
 						// A third string is sent only when ClinicSettings.rtd() returns 3.
 						if (ClinicSettings.rtd() == 3)
 						{
 							byte[] thirdBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwb()));
-							form.rjy.Write(thirdBytes, 0, thirdBytes.Length);
+							form._displayPort.Write(thirdBytes, 0, thirdBytes.Length);
 						}
 					}
 					else if (Operators.CompareString(terminal, ac.TA_ALEXON, false) == 0)
 					{
-						form.rlb.Clear();
-						form.rlc = "";
+						form._lastBuffer.Clear();
+						form._lastTelNo = "";
 						byte[] resetBytes = Encoding.GetEncoding(kk.adnr()).GetBytes(DateAndTime.Now.ToString(kk.adwc()));
-						form.rjy.Write(resetBytes, 0, resetBytes.Length);
+						form._displayPort.Write(resetBytes, 0, resetBytes.Length);
 					}
 				}
-				// xdo() runs whether or not the port was open.
-				form.xdo();
-				if (form.rlh != null)
+				// ClosePorts() runs whether or not the port was open.
+				form.ClosePorts();
+				if (form._udpClient != null)
 				{
 					try
 					{
-						// Close errors are swallowed so shutdown can go on. If Close throws, rlh
+						// Close errors are swallowed so shutdown can go on. If Close throws, _udpClient
 						// stays set.
-						form.rlh.Close();
-						form.rlh = null;
+						form._udpClient.Close();
+						form._udpClient = null;
 					}
 					catch (Exception ex)
 					{
@@ -708,15 +708,15 @@ namespace EvviZo
 				// The terminal type is checked when the dialog is created. Changing it later does
 				// not change an open dialog.
 				bool isAloha = Operators.CompareString(ClinicSettings.S(), ac.ALOHA, false) == 0;
-				if (form.rlk == null)
+				if (form._callingHistoryDialog == null)
 				{
-					form.rlk = new DialogCallingHistory(form, form.rld, isAloha);
-					form.rlk.FormClosed += new FormClosedEventHandler(form.rmr);
-					form.rlk.Show();
+					form._callingHistoryDialog = new DialogCallingHistory(form, form._isCalling, isAloha);
+					form._callingHistoryDialog.FormClosed += new FormClosedEventHandler(form.OnCallingHistoryClosed);
+					form._callingHistoryDialog.Show();
 				}
 				else
 				{
-					form.rlk.Activate();
+					form._callingHistoryDialog.Activate();
 				}
 			}
 		}

@@ -418,7 +418,7 @@ namespace EvviZo
                         string dataKbn = strArray[1];
 
                         //DB更新状況表示
-                        rju.SetUpMsg("動物マスタデータ更新 " + Conversions.ToString(i) + "/" + Conversions.ToString(CustIDList.Count) + "件");
+                        Splash.SetUpMsg("動物マスタデータ更新 " + Conversions.ToString(i) + "/" + Conversions.ToString(CustIDList.Count) + "件");
                         //
                         sqlCommand6.Parameters.Clear();
                         // DATA_KBN is matched against SALES_DATE as given, with no conversion.

@@ -308,7 +308,7 @@ namespace EvviZo
 		private void SetSplashProgress(int step)
 		{
 			_splashStep = step;
-			rju.SetUpProgress(step * 100 / 8);
+			Splash.SetUpProgress(step * 100 / 8);
 		}
 
 		/// <summary>
@@ -497,52 +497,8 @@ namespace EvviZo
 			CustomerButton_Click(sender, e);
 		}
 
-		// The other pieces name these fields and handlers by their short names.
-		internal static float ril => _appSize;
-		internal AppConst.ProductType rio => _productKind;
-		internal bool riq => _isServer;
-		internal string rir => _version;
-		internal string ris => _statusText;
-		internal FormHome riu { get => _childFormHome; set => _childFormHome = value; }
-		internal FormCustInfo riv { get => _childFormCustInfo; set => _childFormCustInfo = value; }
-		internal FormSearch riw { get => _childFormSearch; set => _childFormSearch = value; }
-		internal FormAccount riy { get => _childFormAccount; set => _childFormAccount = value; }
-		internal FormConsultHistory riz { get => _childFormConsultHistory; set => _childFormConsultHistory = value; }
-		internal FormReserve rja { get => _childFormReserve; set => _childFormReserve = value; }
-		internal FormSales rjb { get => _childFormSales; set => _childFormSales = value; }
-		internal FormSpreadsheet rjc { get => _childFormSpreadSheet; set => _childFormSpreadSheet = value; }
-		internal FormInsRezept rjd { get => _childFormInsRezept; set => _childFormInsRezept = value; }
-		internal FormDM rje { get => _childFormDM; set => _childFormDM = value; }
-		internal FormSpecList rjf { get => _childFormSpecList; set => _childFormSpecList = value; }
-		internal FormBizVisitCount rjg { get => _childFormBizVisitCount; set => _childFormBizVisitCount = value; }
-		internal FormBizCustDataByRyokinNo rjh { get => _childFormBizCustDataByRyokinNo; set => _childFormBizCustDataByRyokinNo = value; }
-		internal FormBizByMonth rji { get => _childFormBizByItemByMonth; set => _childFormBizByItemByMonth = value; }
-		internal bool rjj => _isStarted;
-		internal SessionInfo rjk { get => _session; set => _session = value; }
-		internal List<SessionEntry> rjl => _sessionEntries;
-		internal SessionEntry rjm { get => _currentEntry; set => _currentEntry = value; }
-		internal string rjp => _lastMessage;
-		internal Process rjr { get => _externalProcess; set => _externalProcess = value; }
-		internal SplashScreen1 rju => _splash ?? (_splash = My.MyProject.Forms.SplashScreen1);
-		internal DataSet rjw { get => _masterDataSet; set => _masterDataSet = value; }
-		internal SerialPort rjy => _displayPort;
-		internal List<string> rkc => _callerLines;
-		internal List<byte> rkr => _line1Buffer;
-		internal string rks { get => _line1TelNo; set => _line1TelNo = value; }
-		internal List<byte> rkv => _line2Buffer;
-		internal string rkw { get => _line2TelNo; set => _line2TelNo = value; }
-		internal List<byte> rkz => _sendBuffer;
-		internal string rla { get => _sendText; set => _sendText = value; }
-		internal List<byte> rlb => _lastBuffer;
-		internal string rlc { get => _lastTelNo; set => _lastTelNo = value; }
-		internal bool rld => _isCalling;
-		internal Timer rle { get => _callingTimer; set => _callingTimer = value; }
-		internal int rlg => _udpPort;
-		internal UdpClient rlh { get => _udpClient; set => _udpClient = value; }
-		internal DataTable rli { get => _callingHistory; set => _callingHistory = value; }
-		internal DataTable rlj { get => _callingHistory2; set => _callingHistory2 = value; }
-		internal DialogCallingHistory rlk { get => _callingHistoryDialog; set => _callingHistoryDialog = value; }
-		internal Timer rll { get => _clockTimer; set => _clockTimer = value; }
+		// The names the other pieces give these fields and handlers.
+		internal SplashScreen1 Splash => _splash ?? (_splash = My.MyProject.Forms.SplashScreen1);
 		private SerialPort primaryPort { get => _displayPort; set => _displayPort = value; }
 		private SerialPort secondaryPort { get => _callerPort; set => _callerPort = value; }
 		private List<byte> primaryBuffer => _displayBuffer;
@@ -552,64 +508,13 @@ namespace EvviZo
 		private Parity parity => _parity;
 		private int dataBits => _dataBits;
 		private StopBits stopBits => _stopBits;
-		internal static string rlm => NdConfigName;
-		internal static string rln => NdConfigName2;
 		private string portErrors = "";
 		private bool resyncRequested;
 		private bool primaryFrameReceived;
 		private bool secondaryFrameReceived;
 
-		private void rlt(object sender, EventArgs e) { RefreshWithHomeOnTop(sender, e); }
-		private void rlu(object sender, EventArgs e) { RefreshAfterSearch(sender, e); }
-		private void rlv(object sender, FormClosingEventArgs e) { ChildForm_FormClosing2(sender, e); }
-		private void rlw(object sender, EventArgs e) { RefreshWithCustInfoOnTop(sender, e); }
-		private void rlx(object sender, EventArgs e) { RefreshWithConsultHistoryOnTop(sender, e); }
-		private void rly(object sender, EventArgs e) { ChildForm_Changed1(sender, e); }
-		private void rlz(object sender, EventArgs e) { ChildForm_Changed2(sender, e); }
-		private void rma(object sender, EventArgs e) { RefreshWithReserveOnTop(sender, e); }
-		private void rmb(object sender, EventArgs e) { RefreshWithSalesOnTop(sender, e); }
-		private void rmc(object sender, EventArgs e) { RefreshWithSpreadSheetOnTop(sender, e); }
-		private void rmd(object sender, EventArgs e) { RefreshWithInsRezeptOnTop(sender, e); }
-		private void rme(object sender, EventArgs e) { RefreshWithBizVisitCountOnTop(sender, e); }
-		private void rmf(object sender, EventArgs e) { RefreshWithBizVisitCountOnTop2(sender, e); }
-		private void rmg(object sender, EventArgs e) { RefreshWithBizByItemByMonthOnTop(sender, e); }
-		private void rmi(object sender, EventArgs e) { ChildForm_Changed3(sender, e); }
-		private void B(object sender, FormClosingEventArgs e) { ChildForm_FormClosing(sender, e); }
-		private void U(object sender, FormClosingEventArgs e) { ChildForm_FormClosing2(sender, e); }
-		private void rmr(object sender, FormClosedEventArgs e) { OnCallingHistoryClosed(sender, e); }
-		private DataRow[] a(string barcode, ref string memberCode) { return FindCustomerByBarcode(barcode, ref memberCode); }
-		private void wu(string custNo) { RoleInfoCreate(custNo); }
-		private void xdo() { ClosePorts(); }
-		private void xdk() { ImportWorkbookToDatabase(); }
-		private string xdp() { return BuildCallHistoryInsertSql(); }
-		private string b(string text, string key) { return ExtractBetween(text, key); }
-		private void rnd(string newsInfo) { StoreNewsTerm(newsInfo); }
-		private void rne(string newsInfo) { StartUpdateIfNewer(newsInfo); }
 		private string BuildUpdateHistoryText() { return BuildReserveList(); }
 		private void OnFullDataReceived(object sender, SerialDataReceivedEventArgs e) { OnPrimaryDataReceived(sender, e); }
 		private void OnBasicDataReceived(object sender, SerialDataReceivedEventArgs e) { SerialPort1_DataReceived(sender, e); }
-
-		internal static class ц
-		{
-			internal static void υ(MDIParentStart form, object sender, EventArgs e) { FormHelpers.ShowCallingHistory(form, sender, e); }
-		}
-
-		// サーバー用DBの初期化 (h7) の各処理
-		private void h8() { ExecuteSettingSql(); }
-		private void hv() { UpdateBloodExamInfoIDS(); }
-		private void hG() { UpdateInsPlanIDS(); }
-		private void hH() { UpdateCustIDS(); }
-		private void hz() { UpdateBloodFormat(); }
-		private void hq() { UpdateInsIDS(); }
-		private void hK() { ApplySetuyakuUpdate(); }
-		private void hs() { ClearYoubiValue(); }
-		private void hd() { ImportToDatabase(); }
-		private void xdi() { xdh(); }
-		private void h1() { SyncSpecData(); }
-		private void hM() { SyncPetSpecData(); }
-		private void hX() { Wk(); }
-		private void hA() { EmptyUpdate(); }
-		private void hr() { Wn(); }
-		private void ht() { InitPetSysMonitor(); }
 	}
 }

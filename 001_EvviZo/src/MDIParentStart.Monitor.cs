@@ -30,10 +30,10 @@ namespace EvviZo
 			wm(calling_data);
 		}
 
-		// The calling timer (rle) stops after its first tick.
+		// The calling timer (_callingTimer) stops after its first tick.
 		private void rmo(object sender, EventArgs e)
 		{
-			rle.Stop();
+			_callingTimer.Stop();
 		}
 
 		// A complete ID frame (STX ... ETX, 31 bytes) from the primary or secondary port: the number
@@ -79,7 +79,7 @@ namespace EvviZo
 		// The first news condition names the editions the news is for.
 		private bool rmz(string condition)
 		{
-			return condition.Contains(((int)rio).ToString());
+			return condition.Contains(((int)_productKind).ToString());
 		}
 
 		// The member table needs no repair command here.

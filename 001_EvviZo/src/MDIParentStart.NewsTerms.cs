@@ -624,7 +624,7 @@ namespace EvviZo
             content.Append(IsServer ? kk.yex() : kk.zch());
             content.Append(kk.zae());
 
-            switch (rio)
+            switch (_productKind)
             {
                 case ac.ProductType.Light:
                     content.Append(kk.ylh());

@@ -48,7 +48,7 @@ namespace EvviZo
 				if ((settingsText != ""))
 				{
 					string value = "";
-					value = b(settingsText, kk.abvn());
+					value = ExtractBetween(settingsText, kk.abvn());
 					// Keys whose value comes back empty are left out, so an existing column value
 					// stays unchanged rather than being cleared.
 					if ((value != ""))
@@ -59,22 +59,22 @@ namespace EvviZo
 						// + separator + "fragment5".
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abvo() + EscapeSqlLiteral(value) + kk.ydw())));
 					}
-					value = b(settingsText, kk.abvp());
+					value = ExtractBetween(settingsText, kk.abvp());
 					if ((value != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abvq() + EscapeSqlLiteral(value) + kk.ydw())));
 					}
-					value = b(settingsText, kk.abvr());
+					value = ExtractBetween(settingsText, kk.abvr());
 					if ((value != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abvs() + EscapeSqlLiteral(value) + kk.ydw())));
 					}
-					value = b(settingsText, kk.abvt());
+					value = ExtractBetween(settingsText, kk.abvt());
 					if ((value != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abvu() + EscapeSqlLiteral(value) + kk.ydw())));
 					}
-					value = b(settingsText, kk.abvv());
+					value = ExtractBetween(settingsText, kk.abvv());
 					if ((value != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abvw() + EscapeSqlLiteral(value) + kk.ydw())));
@@ -85,142 +85,142 @@ namespace EvviZo
 				if ((settingsText != ""))
 				{
 					string optionValue = "";
-					optionValue = b(settingsText, kk.abvx());
+					optionValue = ExtractBetween(settingsText, kk.abvx());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abvy() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abvz());
+					optionValue = ExtractBetween(settingsText, kk.abvz());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwa() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwb());
+					optionValue = ExtractBetween(settingsText, kk.abwb());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwc() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwd());
+					optionValue = ExtractBetween(settingsText, kk.abwd());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwe() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwf());
+					optionValue = ExtractBetween(settingsText, kk.abwf());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwg() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwh());
+					optionValue = ExtractBetween(settingsText, kk.abwh());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwi() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwj());
+					optionValue = ExtractBetween(settingsText, kk.abwj());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwk() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwl());
+					optionValue = ExtractBetween(settingsText, kk.abwl());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwm() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwn());
+					optionValue = ExtractBetween(settingsText, kk.abwn());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwo() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwp());
+					optionValue = ExtractBetween(settingsText, kk.abwp());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwq() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwr());
+					optionValue = ExtractBetween(settingsText, kk.abwr());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abws() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwt());
+					optionValue = ExtractBetween(settingsText, kk.abwt());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwu() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwv());
+					optionValue = ExtractBetween(settingsText, kk.abwv());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abww() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwx());
+					optionValue = ExtractBetween(settingsText, kk.abwx());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abwy() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abwz());
+					optionValue = ExtractBetween(settingsText, kk.abwz());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxa() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxb());
+					optionValue = ExtractBetween(settingsText, kk.abxb());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxc() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxd());
+					optionValue = ExtractBetween(settingsText, kk.abxd());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxe() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxf());
+					optionValue = ExtractBetween(settingsText, kk.abxf());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxg() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxh());
+					optionValue = ExtractBetween(settingsText, kk.abxh());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxi() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxj());
+					optionValue = ExtractBetween(settingsText, kk.abxj());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxk() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxl());
+					optionValue = ExtractBetween(settingsText, kk.abxl());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxm() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxn());
+					optionValue = ExtractBetween(settingsText, kk.abxn());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxo() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxp());
+					optionValue = ExtractBetween(settingsText, kk.abxp());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxq() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxr());
+					optionValue = ExtractBetween(settingsText, kk.abxr());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxs() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxt());
+					optionValue = ExtractBetween(settingsText, kk.abxt());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxu() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxv());
+					optionValue = ExtractBetween(settingsText, kk.abxv());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxw() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxx());
+					optionValue = ExtractBetween(settingsText, kk.abxx());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abxy() + EscapeSqlLiteral(optionValue) + kk.ydw())));
 					}
-					optionValue = b(settingsText, kk.abxz());
+					optionValue = ExtractBetween(settingsText, kk.abxz());
 					if ((optionValue != ""))
 					{
 						setClause.Append((((setClause.Length != 0) ? (kk.ypo()) : "") + (kk.abya() + EscapeSqlLiteral(optionValue) + kk.ydw())));

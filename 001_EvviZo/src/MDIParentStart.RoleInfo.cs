@@ -15,7 +15,7 @@ namespace EvviZo
 		{
 			// The list is cleared first, so a failed or empty lookup leaves it empty instead of
 			// holding the previous pet.
-			rjl.Clear();
+			_sessionEntries.Clear();
             try
 			{
 				SqlDataAdapter adapter = new SqlDataAdapter(QueryTable.SELECT + QueryPara.TBL_PETDATA + QueryPara.WHERE + " ( PetID = @PetID ) " + QueryPara.DelFlag, MdiParentMyDB.ConnectionString);
@@ -104,7 +104,7 @@ namespace EvviZo
 						// only ever holds entries with their images attached.
 						RoleInfoCreatePhoto(ref  tmpPetRoleInfo);
 
-						rjl.Add(tmpPetRoleInfo);
+						_sessionEntries.Add(tmpPetRoleInfo);
 					}
 				}
 			}
@@ -149,19 +149,19 @@ namespace EvviZo
 
 		private void ImportZipCsv()
 		{
-			// Each call replaces the whole DataSet. The two loads are independent, so rjw may end
+			// Each call replaces the whole DataSet. The two loads are independent, so _masterDataSet may end
 			// up with zero, one or two tables.
-			rjw = new DataSet();
+			_masterDataSet = new DataSet();
 			try
 			{
 				using (SqlDataAdapter adapter = new SqlDataAdapter(QueryTable.SELECT + QueryPara.ZIP_ALL + " where PCAFlag = 0" , MdiParentMyDB2.ConnectionString))
 				{
 					var tbl = new DataTable();
 					adapter.Fill(tbl);
-					// The table is named after its query constant so callers can find it in rjw by
+					// The table is named after its query constant so callers can find it in _masterDataSet by
 					// that name. Copy adds a separate table to the set.
 					tbl.TableName = QueryPara.ZIP_ALL;
-					rjw.Tables.Add(tbl.Copy());
+					_masterDataSet.Tables.Add(tbl.Copy());
 				}
 			}
 			catch (System.Exception excep)
@@ -177,7 +177,7 @@ namespace EvviZo
 					var tbl2 = new DataTable();
 					adapter2.Fill(tbl2);
 					tbl2.TableName = QueryPara.ZIP_REGIST_ADDRESS;
-					rjw.Tables.Add(tbl2.Copy());
+					_masterDataSet.Tables.Add(tbl2.Copy());
 				}
 			}
 			catch (System.Exception excep)

@@ -31,7 +31,7 @@ namespace EvviZo
                 (string)g.kk.zae());
             // An edition outside the listed cases adds nothing here, but the separator after it is
             // still written, so the field count stays the same.
-            switch (rio)
+            switch (_productKind)
             {
                 case w.ac.ProductType.Light:
                     {
@@ -123,7 +123,7 @@ namespace EvviZo
             var version = GetType().Assembly.GetName().Version;
             builder.Append(
                 string.Format(
-                    (string)g.kk.achr(), version.Major, version.Minor, version.Build, version.Revision) + ris);
+                    (string)g.kk.achr(), version.Major, version.Minor, version.Build, version.Revision) + _statusText);
             builder.Append(
                 (string)g.kk.zae());
 
@@ -159,7 +159,7 @@ namespace EvviZo
             if (IsServer == true)
             {
                 // Trial editions never reset the ND master data, even when w.ClinicSettings.d() is true.
-                if (w.ClinicSettings.d() == true && rio != w.ac.ProductType.Trial)
+                if (w.ClinicSettings.d() == true && _productKind != w.ac.ProductType.Trial)
                 {
                     hW();
                 }
@@ -169,29 +169,29 @@ namespace EvviZo
                 // repair is recorded.
                 hh();
                 he();
-                h8();
-                hv();
-                hG();
-                hH();
-                hz();
-                hq();
-                hK();
-                hs();
-                hd();
-                xdi();
-                h1();
-                hM();
+                ExecuteSettingSql();
+                UpdateBloodExamInfoIDS();
+                UpdateInsPlanIDS();
+                UpdateCustIDS();
+                UpdateBloodFormat();
+                UpdateInsIDS();
+                ApplySetuyakuUpdate();
+                ClearYoubiValue();
+                ImportToDatabase();
+                xdh();
+                SyncSpecData();
+                SyncPetSpecData();
                 hE();
                 hS();
                 h2();
-                hX();
-                hA();
+                Wk();
+                EmptyUpdate();
             }
 
             // These two steps run on every installation, server or not, and always after any
             // upgrades.
-            hr();
-            ht();
+            Wn();
+            InitPetSysMonitor();
         }
 
         private void hW()

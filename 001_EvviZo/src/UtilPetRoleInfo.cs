@@ -2,7 +2,7 @@ using System.Collections.Generic;
 
 namespace EvviZo
 {
-	// One entry of the pet list kept by the main window (rjl); rjm is the selected one.
+	// One entry of the pet list kept by the main window (_sessionEntries); _currentEntry is the selected one.
 	public class SessionEntry
 	{
 		public string aao = "";

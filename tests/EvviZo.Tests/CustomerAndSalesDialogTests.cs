@@ -24,7 +24,7 @@ namespace EvviZo.Tests.Jobs
 		// The main window's postal data as the start leaves it (ImportZipCsv makes the set, then fills it).
 		private static void ZipDataLoaded()
 		{
-			Reflect.Set(Reflect.Main(), "rjw", new System.Data.DataSet());
+			Reflect.Set(Reflect.Main(), "_masterDataSet", new System.Data.DataSet());
 		}
 
 		// Where the action stopped (the message of what it threw, as the control raised it); null when it ran through.

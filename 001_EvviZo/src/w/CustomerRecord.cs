@@ -1,6 +1,6 @@
 namespace w
 {
-    // The customer record the main window keeps for the customer it has open (MDIParentStart.rjk), filled
+    // The customer record the main window keeps for the customer it has open (MDIParentStart._session), filled
     // from the customer table by MDIParentStart.wa; the customer screen copies it (mw).
     internal partial class CustomerRecord
     {
