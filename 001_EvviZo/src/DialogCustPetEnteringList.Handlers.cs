@@ -64,7 +64,7 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// チェックしたレコードの来院中フラグを顧客・ペットとも外す（MDIParentStart.hV と同じ更新）
+        /// チェックしたレコードの来院中フラグを顧客・ペットとも外す（MDIParentStart.ClearVisitingFlags と同じ更新）
         /// </summary>
         private void btn_delete_Click(object sender, EventArgs e)
         {

@@ -47,7 +47,7 @@ namespace EvviZo
 			btn_ok.Enabled = !lbl_warn.Visible;
 		}
 
-		// Stores the nickname of this PC (the main window's statements, MDIParentStart.Wn).
+		// Stores the nickname of this PC (the main window's statements, MDIParentStart.RegisterPcNickname).
 		private void btn_ok_Click(object sender, EventArgs e)
 		{
 			string nickname = tbx_pc_nickname.Text.Trim();

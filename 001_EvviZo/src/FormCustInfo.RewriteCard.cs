@@ -407,7 +407,7 @@ namespace EvviZo
                     if (fields.Length == 5)
                     {
                         string cardValue = fields[4];
-                        global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(cardValue);
+                        global::EvviZo.My.MyProject.Forms.MDIParentStart.SelectKarte(cardValue);
                         global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(cardValue);
                     }
                 }

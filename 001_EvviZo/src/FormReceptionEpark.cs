@@ -568,7 +568,7 @@ namespace EvviZo
 			if (underExam) {
 				ChangeVisitorStatusById(visitor_id, VisitorStatus.UnderExam);
 			}
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(karte_no);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.SelectKarte(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
 			global::w.EtcFunction.xht(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;

@@ -548,7 +548,7 @@ namespace EvviZo
             }
             try
             {
-                hD();
+                RestorePcKarteDatabase();
             }
             catch (Exception)
             {
@@ -633,19 +633,19 @@ namespace EvviZo
             }
 
             // テーブルがまだ作成されていない場合は作成する
-            if (!tables.Contains(global::w.ac.O)) r(command);
-            if (!tables.Contains(global::w.ac.n)) z(command);
-            if (!tables.Contains(global::w.ac.k)) q(command);
-            if (!tables.Contains(global::w.ac.C)) K(command);
-            if (!tables.Contains(global::w.ac.ob)) s(command);
-            if (!tables.Contains(global::w.ac.i)) d(command);
-            if (!tables.Contains(global::w.ac.l)) y(command);
-            if (!tables.Contains(global::w.ac.u)) rmv(command);
+            if (!tables.Contains(global::w.ac.O)) CreatePetTypeSectTable(command);
+            if (!tables.Contains(global::w.ac.n)) CreateMfeeTable(command);
+            if (!tables.Contains(global::w.ac.k)) CreateMfileTables(command);
+            if (!tables.Contains(global::w.ac.C)) CreateKartTable(command);
+            if (!tables.Contains(global::w.ac.ob)) CreateMstservTable(command);
+            if (!tables.Contains(global::w.ac.i)) CreateIdxTable(command);
+            if (!tables.Contains(global::w.ac.l)) CreateTaxsTable(command);
+            if (!tables.Contains(global::w.ac.u)) CreateReserveTable(command);
             string tableName = "";
-            if (!tables.Contains(global::w.ac.m)) X(command);
-            if (!tables.Contains(global::w.ac.P)) N(command);
+            if (!tables.Contains(global::w.ac.m)) CreateKindTable(command);
+            if (!tables.Contains(global::w.ac.P)) CreatePriceTable(command);
             tableName = global::w.ac.wa;
-            if (!tables.Contains(tableName)) j(command);
+            if (!tables.Contains(tableName)) CreatePersonTable(command);
             tableName = global::w.ac.ww;
             if (!tables.Contains(tableName)) rmy(command);
         }
@@ -683,30 +683,30 @@ namespace EvviZo
 
             // テーブルがまだ作成されていない場合は作成する
             if (!tables.Contains("TXKRN210CHARGECODE")) CreateChargeCodeTable(command);
-            if (!tables.Contains(global::w.ac.we)) H(command);
+            if (!tables.Contains(global::w.ac.we)) CreateTableTable(command);
             string tableName = "";
             tableName = global::w.ac.wy;
-            if (!tables.Contains(tableName)) t(command);
+            if (!tables.Contains(tableName)) CreatePassbookTable(command);
             tableName = global::w.ac.w1;
-            if (!tables.Contains(tableName)) M(command);
+            if (!tables.Contains(tableName)) CreateSr7renpaTable(command);
             tableName = global::w.ac.wt;
-            if (!tables.Contains(tableName)) E(command);
+            if (!tables.Contains(tableName)) CreateTlogTable(command);
             tableName = global::w.ac.wM;
-            if (!tables.Contains(tableName)) S(command);
+            if (!tables.Contains(tableName)) CreateTimsTable(command);
             tableName = global::w.ac.wE;
-            if (!tables.Contains(tableName)) rmw(command);
+            if (!tables.Contains(tableName)) CreateSysmTable(command);
             tableName = global::w.ac.wS;
-            if (!tables.Contains(tableName)) A(command);
+            if (!tables.Contains(tableName)) CreateDeptTable(command);
             tableName = global::w.ac.w2;
-            if (!tables.Contains(tableName)) rmx(command);
+            if (!tables.Contains(tableName)) CreateSysTable(command);
             tableName = global::w.ac.wX;
-            if (!tables.Contains(tableName)) wq(command);
+            if (!tables.Contains(tableName)) CreateOwnerNoTable(command);
             tableName = global::w.ac.wN;
-            if (!tables.Contains(tableName)) wK(command);
+            if (!tables.Contains(tableName)) CreateKaikeiKbnTable(command);
             tableName = global::w.ac.wA;
-            if (!tables.Contains(tableName)) ws(command);
+            if (!tables.Contains(tableName)) CreateOpeKbnTable(command);
             tableName = global::w.ac.wj;
-            if (!tables.Contains(tableName)) wd(command);
+            if (!tables.Contains(tableName)) CreateInOutKbnTable(command);
             tableName = global::w.ac.wJ;
             if (!tables.Contains(tableName)) J(command);
             tableName = global::w.ac.wV;

@@ -437,7 +437,7 @@ namespace EvviZo
 				{
 					// DataReceived runs on a worker thread, so display work is marshalled to the
 					// UI thread.
-					Invoke(new Delegate_DispCalling(this.wm), _sendText);
+					Invoke(new Delegate_DispCalling(this.ShowIncomingCall), _sendText);
 				}
 				// The buffer is cleared after every complete line, whether or not the prefix
 				// matched.
@@ -462,7 +462,7 @@ namespace EvviZo
 				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _lastTelNo);
 				if (_lastTelNo.StartsWith(global::g.kk.adnu()))
 				{
-					Invoke(new Delegate_DispCalling(this.wm), _lastTelNo);
+					Invoke(new Delegate_DispCalling(this.ShowIncomingCall), _lastTelNo);
 				}
 				_lastBuffer.Clear();
 			}
@@ -540,7 +540,7 @@ namespace EvviZo
 			{
 				_callingTimer = new System.Windows.Forms.Timer();
 				_callingTimer.Interval = 400;
-				_callingTimer.Tick += this.rmo;
+				_callingTimer.Tick += this.CallingTimer_Tick;
 			}
 
 			// A second call while the listener exists does nothing, so the port is bound only
@@ -623,7 +623,7 @@ namespace EvviZo
 				string str = System.Text.Encoding.UTF8.GetString(ret);
 				// Invoke blocks this callback until the UI thread has handled the text, keeping
 				// messages in order.
-				Invoke(new System.Action<string>(this.wP), str);
+				Invoke(new System.Action<string>(this.ShowRelayedCall), str);
 
 
 				//非同期受信を開始する

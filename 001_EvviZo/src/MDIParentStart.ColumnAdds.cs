@@ -4,7 +4,7 @@ namespace EvviZo
 {
     public partial class MDIParentStart
     {
-        private static void xen(System.Data.SqlClient.SqlCommand command)
+        private static void AddKyokenColumns(System.Data.SqlClient.SqlCommand command)
         {
             try
             {
@@ -90,7 +90,7 @@ namespace EvviZo
             }
         }
 
-        private static void xeo(System.Data.SqlClient.SqlCommand command)
+        private static void AddFilaExamColumns(System.Data.SqlClient.SqlCommand command)
         {
             try
             {
@@ -197,42 +197,42 @@ namespace EvviZo
                 value2 = g.kk.acjt();
                 value3 = g.kk.ackh();
                 value4 = g.kk.acjv();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.acki();
                 value2 = g.kk.acjt();
                 value3 = g.kk.ackj();
                 value4 = g.kk.ackk();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.ackl();
                 value2 = g.kk.acjt();
                 value3 = g.kk.ackm();
                 value4 = g.kk.acjv();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.ackn();
                 value2 = g.kk.acjt();
                 value3 = g.kk.acko();
                 value4 = g.kk.yzd();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.ackp();
                 value2 = g.kk.acjt();
                 value3 = g.kk.ackq();
                 value4 = g.kk.acjv();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.ackr();
                 value2 = g.kk.acjt();
                 value3 = g.kk.acks();
                 value4 = g.kk.yzd();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.ackt();
                 value2 = g.kk.acjt();
                 value3 = g.kk.acku();
                 value4 = g.kk.yzd();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.ackv();
                 value2 = g.kk.acjt();
                 value3 = g.kk.ackw();
                 value4 = g.kk.acjv();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
             }
             catch (Exception ex)
             {
@@ -274,7 +274,7 @@ namespace EvviZo
                 value2 = g.kk.acjf();
                 value3 = g.kk.acjp();
                 value4 = g.kk.acjq();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
             }
             catch (Exception ex)
             {
@@ -294,17 +294,17 @@ namespace EvviZo
                 value2 = g.kk.aciy();
                 value3 = g.kk.aciz();
                 value4 = g.kk.acja();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.acjb();
                 value2 = g.kk.aciy();
                 value3 = g.kk.acjc();
                 value4 = g.kk.acjd();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
                 value1 = g.kk.acje();
                 value2 = g.kk.acjf();
                 value3 = g.kk.acjg();
                 value4 = g.kk.acjh();
-                this.a(command, value1, value2, value3, value4);
+                this.InsertRowIfMissing(command, value1, value2, value3, value4);
             }
             catch (Exception ex)
             {
@@ -312,7 +312,7 @@ namespace EvviZo
             }
         }
 
-        private bool a(System.Data.SqlClient.SqlCommand command, string value1, string value2, string value3, string value4)
+        private bool InsertRowIfMissing(System.Data.SqlClient.SqlCommand command, string value1, string value2, string value3, string value4)
         {
             bool inserted = false;
             try
@@ -339,9 +339,9 @@ namespace EvviZo
         {
         }
 
-        private void rnc(object sender, EventArgs e)
+        private void ReadUpdaterNewsOnIdle(object sender, EventArgs e)
         {
-            System.Windows.Forms.Application.Idle -= new EventHandler(rnc);
+            System.Windows.Forms.Application.Idle -= new EventHandler(ReadUpdaterNewsOnIdle);
             if (_externalProcess != null)
             {
                 string originalName = "";
@@ -421,13 +421,13 @@ namespace EvviZo
 
                         text = builder.ToString();
                         StartUpdateIfNewer(text);
-                        this.rlo(text);
+                        this.ShowNews(text);
                     }
                 }
             }
         }
 
-        private string F(string text, string key)
+        private string GetNewsItem(string text, string key)
         {
             int start = text.IndexOf(g.kk.acik() + key);
             string result;
@@ -452,10 +452,10 @@ namespace EvviZo
             return result;
         }
 
-        private bool D(string text)
+        private bool IsNewsDateCurrent(string text)
         {
             bool result = false;
-            string dateText = this.F(text, g.kk.acij());
+            string dateText = this.GetNewsItem(text, g.kk.acij());
             string storedDate = w.EtcFunction.GetRegValue(g.kk.zac(), w.ac.w5, "");
             if (string.IsNullOrEmpty(dateText) || !Microsoft.VisualBasic.Information.IsDate(dateText))
             {

@@ -19,7 +19,7 @@ namespace EvviZo
         /// <summary>
         /// サーバーDBへの接続問題を解消するために追加
         /// </summary>
-        private void hE()
+        private void FixServerDbAccess()
         {
             // bool1 records whether the lookup returned a non-DBNull value. bool2 is read only
             // when bool1 is true. Any failure in this block leaves both false, so the repair steps
@@ -140,10 +140,10 @@ namespace EvviZo
         /// <summary>
         /// サーバーDBへの接続問題を解消するために追加
         /// </summary>
-        private void hS()
+        private void FixServerDbAccess2()
         {
-            // Same check-and-grant sequence as hE, applied to ac.R. The schema step is delegated
-            // to wG.
+            // Same check-and-grant sequence as FixServerDbAccess, applied to ac.R. The schema step is delegated
+            // to UpdateGeneralMaster.
             var ebma = ac.R;
 
             bool bool1 = false;
@@ -200,9 +200,9 @@ namespace EvviZo
                     {
                         csif.Open();
                         SqlCommand cmd = csif.CreateCommand();
-                        // An exception from wG aborts the grant steps through the return in the
+                        // An exception from UpdateGeneralMaster aborts the grant steps through the return in the
                         // catch below.
-                        wG(cmd);
+                        UpdateGeneralMaster(cmd);
                     }
                 }
                 catch (Exception ex)
@@ -256,7 +256,7 @@ namespace EvviZo
         /// <summary>
         /// 本来はプログラムの中に入れたくないのだが・・・実施、呼び出し元の辛さ。
         /// </summary>
-        private void h2()
+        private void RunInsurancePlanTypeCorrection()
         {
             // Whole days from the date in NdConfigName to today. A date still in the future gives a
             // negative count, so nothing runs before that day. For example, a date 10 days ahead
@@ -266,7 +266,7 @@ namespace EvviZo
                 Conversions.ToDate(MDIParentStart.NdConfigName), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
             if (lw < 0L)
                 return;
-            // Same check sequence as hE, applied to ac.nz.
+            // Same check sequence as FixServerDbAccess, applied to ac.nz.
             string ebma = ac.nz;
             bool bool1 = false;
             bool bool2 = false;

@@ -10,7 +10,7 @@ namespace EvviZo
 {
     public partial class MDIParentStart : System.Windows.Forms.Form
     {
-        private void Wn()
+        private void RegisterPcNickname()
         {
             m_mac_or_ip_addr = EtcFunction.z();
             if (Operators.CompareString(m_mac_or_ip_addr, "", false) == 0)
@@ -77,7 +77,7 @@ namespace EvviZo
             }
         }
 
-        private void Wk()
+        private void StoreServerMachineId()
         {
             if (!EtcFunction.IsServerPC())
             {
@@ -174,7 +174,7 @@ namespace EvviZo
             }
         }
 
-        internal void wl(string karteNo)
+        internal void SelectKarte(string karteNo)
         {
             string rawKarteNo = karteNo;
             var separators = new char[] { '\0' };
@@ -212,7 +212,7 @@ namespace EvviZo
             separators = new char[] { '-' };
             string custNo = fullKarteNo.Split(separators)[0];
             m_cust_no_selected = custNo;
-            wa(custNo);
+            LoadCustomerRecord(custNo);
             RoleInfoCreate(custNo);
             int first = 0;
             int last = checked(_sessionEntries.Count - 1);
@@ -229,7 +229,7 @@ namespace EvviZo
             EtcFunction.c(_currentEntry.w);
         }
 
-        private void wa(string custNo)
+        private void LoadCustomerRecord(string custNo)
         {
             var adapter = new SqlDataAdapter(g.kk.ypv() + ac.TBL_CUSTDATA + g.kk.aaqe() + EscapeSqlLiteral(custNo) + g.kk.ydw(), ac.ConnectionString1);
             var table = new DataTable();

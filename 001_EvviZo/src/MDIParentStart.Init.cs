@@ -245,7 +245,7 @@ namespace EvviZo
 				SetSplashProgress(3);
 				InitializeDB();
 				SetSplashProgress(4);
-				h7();
+				InitializeServerDatabase();
 				SetSplashProgress(5);
 				LoadMasterData();
 				CreateDataDirectories();

@@ -32,7 +32,7 @@ namespace EvviZo
             }
         }
 
-        private static void xee(System.Data.SqlClient.SqlCommand @as)
+        private static void UpdateNyoExamColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -59,7 +59,7 @@ namespace EvviZo
             }
         }
 
-        private static void xef(System.Data.SqlClient.SqlCommand @as)
+        private static void AddCustDataColumns(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -93,7 +93,7 @@ namespace EvviZo
             }
         }
 
-        private void wx(System.Data.SqlClient.SqlCommand @as)
+        private void AddNdMasterColumns(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -191,7 +191,7 @@ namespace EvviZo
             }
         }
 
-        private void wg(System.Data.SqlClient.SqlCommand @as)
+        private void UpdateBloodExamColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -277,7 +277,7 @@ namespace EvviZo
             }
         }
 
-        private void wF(System.Data.SqlClient.SqlCommand @as)
+        private void AddHospColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -326,7 +326,7 @@ namespace EvviZo
             }
         }
 
-        private static void xei(System.Data.SqlClient.SqlCommand @as)
+        private static void AddSpecColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -349,7 +349,7 @@ namespace EvviZo
             }
         }
 
-        private static void xej(System.Data.SqlClient.SqlCommand @as)
+        private static void AddReserveColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -395,7 +395,7 @@ namespace EvviZo
             }
         }
 
-        private static void xek(System.Data.SqlClient.SqlCommand @as)
+        private static void AddSpecAccntSettingColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {
@@ -418,7 +418,7 @@ namespace EvviZo
             }
         }
 
-        private static void xel(System.Data.SqlClient.SqlCommand @as)
+        private static void AddDeadLostColumn(System.Data.SqlClient.SqlCommand @as)
         {
             try
             {

@@ -16,7 +16,7 @@ namespace EvviZo
 
 		// An incoming call line from a caller-ID port (or a client's relay): the calling panel shows
 		// its time and text until Timer2 switches back to the status panel.
-		private void wm(string calling_data)
+		private void ShowIncomingCall(string calling_data)
 		{
 			_isCalling = true;
 			lbl_nd_calling_time.Text = DateAndTime.Now.ToString("HH:mm");
@@ -25,13 +25,13 @@ namespace EvviZo
 		}
 
 		// A call relayed by a client PC over UDP.
-		private void wP(string calling_data)
+		private void ShowRelayedCall(string calling_data)
 		{
-			wm(calling_data);
+			ShowIncomingCall(calling_data);
 		}
 
 		// The calling timer (_callingTimer) stops after its first tick.
-		private void rmo(object sender, EventArgs e)
+		private void CallingTimer_Tick(object sender, EventArgs e)
 		{
 			_callingTimer.Stop();
 		}
@@ -51,19 +51,19 @@ namespace EvviZo
 			{
 				return false;
 			}
-			BeginInvoke(new Delegate_DispCalling(wm), number);
+			BeginInvoke(new Delegate_DispCalling(ShowIncomingCall), number);
 			return true;
 		}
 
-		// The first grant step of hS: the same schema statement hE runs on the master database.
-		private void wG(SqlCommand cmd)
+		// The first grant step of FixServerDbAccess2: the same schema statement FixServerDbAccess runs on the master database.
+		private void UpdateGeneralMaster(SqlCommand cmd)
 		{
 			cmd.CommandText = Conversions.ToString(global::g.kk.yyj()) + global::w.ac.MST_GENERAL + Conversions.ToString(global::g.kk.accn());
 			cmd.ExecuteNonQuery();
 		}
 
 		// The news the updater left (ac.nk): its page is shown when it targets this PC and is within its term.
-		private void rlo(string newsInfo)
+		private void ShowNews(string newsInfo)
 		{
 			if (!IsTargetMatched(newsInfo) || !IsNewsTermValid(newsInfo))
 			{
@@ -71,13 +71,13 @@ namespace EvviZo
 			}
 			using (DialogNews news = new DialogNews())
 			{
-				news.NewsPath = F(newsInfo, Conversions.ToString(global::g.kk.goci()));
+				news.NewsPath = GetNewsItem(newsInfo, Conversions.ToString(global::g.kk.goci()));
 				news.ShowDialog(this);
 			}
 		}
 
 		// The first news condition names the editions the news is for.
-		private bool rmz(string condition)
+		private bool MatchesEdition(string condition)
 		{
 			return condition.Contains(((int)_productKind).ToString());
 		}

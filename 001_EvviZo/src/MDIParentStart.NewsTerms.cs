@@ -22,7 +22,7 @@ namespace EvviZo
             {
                 string termDate = "";
                 string displayCount = "";
-                string[] termParts = Strings.Split(F(newsInfo, kk.achx()), kk.zae());
+                string[] termParts = Strings.Split(GetNewsItem(newsInfo, kk.achx()), kk.zae());
                 bool isValidDate = true;
 
                 if (Information.IsDate(termParts[0]))
@@ -62,37 +62,37 @@ namespace EvviZo
 
         private bool IsTargetMatched(string newsInfo)
         {
-            string firstCondition = F(newsInfo, kk.acie());
+            string firstCondition = GetNewsItem(newsInfo, kk.acie());
             bool isMatched;
 
-            if (string.Compare(firstCondition, "", false) != 0 && !rmz(firstCondition))
+            if (string.Compare(firstCondition, "", false) != 0 && !MatchesEdition(firstCondition))
             {
                 isMatched = false;
             }
             else
             {
-                string versionCondition = F(newsInfo, kk.acif());
+                string versionCondition = GetNewsItem(newsInfo, kk.acif());
                 if (string.Compare(versionCondition, "", false) != 0 && !MatchesProgramVersion(versionCondition))
                 {
                     isMatched = false;
                 }
                 else
                 {
-                    string flagCondition = F(newsInfo, kk.acig());
+                    string flagCondition = GetNewsItem(newsInfo, kk.acig());
                     if (string.Compare(flagCondition, "", false) != 0 && !MatchesNdFlag(flagCondition))
                     {
                         isMatched = false;
                     }
                     else
                     {
-                        string osCondition = F(newsInfo, kk.acih());
+                        string osCondition = GetNewsItem(newsInfo, kk.acih());
                         if (string.Compare(osCondition, "", false) != 0 && !MatchesOsVersion(osCondition))
                         {
                             isMatched = false;
                         }
                         else
                         {
-                            string optionCondition = F(newsInfo, kk.acii());
+                            string optionCondition = GetNewsItem(newsInfo, kk.acii());
                             if (string.Compare(optionCondition, "", false) != 0 && !MatchesInstalledOption(optionCondition))
                             {
                                 isMatched = false;
@@ -304,7 +304,7 @@ namespace EvviZo
 
         private bool IsNewsTermValid(string newsInfo)
         {
-            string termText = F(newsInfo, kk.achx());
+            string termText = GetNewsItem(newsInfo, kk.achx());
             string[] termParts = termText.Split(',');
 
             bool isValid;
@@ -501,7 +501,7 @@ namespace EvviZo
         private void StartUpdateIfNewer(string newsInfo)
         {
             bool isOk = false;
-            isOk = D(newsInfo);
+            isOk = IsNewsDateCurrent(newsInfo);
 
             if (!isOk)
             {
@@ -520,7 +520,7 @@ namespace EvviZo
                 return;
             }
 
-            string newVersion = F(newsInfo, kk.achu());
+            string newVersion = GetNewsItem(newsInfo, kk.achu());
             string currentVersion = "";
 
             using (SqlConnection connection = new SqlConnection(ac.ConnectionString1))
@@ -557,7 +557,7 @@ namespace EvviZo
 
         private bool IsInDisplayPeriod(string newsInfo)
         {
-            string periodText = F(newsInfo, kk.acht());
+            string periodText = GetNewsItem(newsInfo, kk.acht());
             bool isInPeriod;
 
             if (string.Compare(periodText, "", false) == 0)
@@ -657,7 +657,7 @@ namespace EvviZo
                 MessageBox.Show(ex.Message);
             }
 
-            xdn();
+            WriteInformationFile();
         }
     }
 }

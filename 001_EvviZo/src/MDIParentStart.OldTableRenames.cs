@@ -11,7 +11,7 @@ namespace EvviZo
 
     public partial class MDIParentStart : Form
     {
-        private void H(SqlCommand @as)
+        private void CreateTableTable(SqlCommand @as)
         {
             try
             {
@@ -46,7 +46,7 @@ namespace EvviZo
             }
         }
 
-        private void r(SqlCommand @as)
+        private void CreatePetTypeSectTable(SqlCommand @as)
         {
             try
             {
@@ -78,7 +78,7 @@ namespace EvviZo
             }
         }
 
-        private void z(SqlCommand @as)
+        private void CreateMfeeTable(SqlCommand @as)
         {
             try
             {
@@ -109,7 +109,7 @@ namespace EvviZo
             }
         }
 
-        private void q(SqlCommand @as)
+        private void CreateMfileTables(SqlCommand @as)
         {
             try
             {
@@ -185,7 +185,7 @@ namespace EvviZo
             }
         }
 
-        private void K(SqlCommand @as)
+        private void CreateKartTable(SqlCommand @as)
         {
             try
             {
@@ -220,7 +220,7 @@ namespace EvviZo
             }
         }
 
-        private void s(SqlCommand @as)
+        private void CreateMstservTable(SqlCommand @as)
         {
             try
             {
@@ -246,7 +246,7 @@ namespace EvviZo
             }
         }
 
-        private void d(SqlCommand @as)
+        private void CreateIdxTable(SqlCommand @as)
         {
             try
             {
@@ -278,7 +278,7 @@ namespace EvviZo
             }
         }
 
-        private void y(SqlCommand @as)
+        private void CreateTaxsTable(SqlCommand @as)
         {
             try
             {
@@ -304,7 +304,7 @@ namespace EvviZo
             }
         }
 
-        private void rmv(SqlCommand @as)
+        private void CreateReserveTable(SqlCommand @as)
         {
             try
             {
@@ -331,7 +331,7 @@ namespace EvviZo
             }
         }
 
-        private void t(SqlCommand @as)
+        private void CreatePassbookTable(SqlCommand @as)
         {
             try
             {
@@ -365,7 +365,7 @@ namespace EvviZo
             }
         }
 
-        private void M(SqlCommand @as)
+        private void CreateSr7renpaTable(SqlCommand @as)
         {
             try
             {
@@ -434,7 +434,7 @@ namespace EvviZo
             }
         }
 
-        private void E(SqlCommand @as)
+        private void CreateTlogTable(SqlCommand @as)
         {
             try
             {
@@ -470,7 +470,7 @@ namespace EvviZo
             }
         }
 
-        private void S(SqlCommand @as)
+        private void CreateTimsTable(SqlCommand @as)
         {
             try
             {
@@ -499,7 +499,7 @@ namespace EvviZo
             }
         }
 
-        private void rmw(SqlCommand @as)
+        private void CreateSysmTable(SqlCommand @as)
         {
             try
             {
@@ -525,7 +525,7 @@ namespace EvviZo
             }
         }
 
-        private void X(SqlCommand @as)
+        private void CreateKindTable(SqlCommand @as)
         {
             try
             {
@@ -556,7 +556,7 @@ namespace EvviZo
             }
         }
 
-        private void N(SqlCommand @as)
+        private void CreatePriceTable(SqlCommand @as)
         {
             try
             {
@@ -583,7 +583,7 @@ namespace EvviZo
             }
         }
 
-        private void A(SqlCommand @as)
+        private void CreateDeptTable(SqlCommand @as)
         {
             try
             {
@@ -622,7 +622,7 @@ namespace EvviZo
             }
         }
 
-        private void j(SqlCommand @as)
+        private void CreatePersonTable(SqlCommand @as)
         {
             try
             {
@@ -648,7 +648,7 @@ namespace EvviZo
             }
         }
 
-        private void rmx(SqlCommand @as)
+        private void CreateSysTable(SqlCommand @as)
         {
             try
             {

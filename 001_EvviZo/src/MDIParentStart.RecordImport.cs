@@ -18,7 +18,7 @@ namespace EvviZo
 		/// decrypting happen before the try block, so they reach the caller instead of returning
 		/// false.
 		/// </summary>
-		private bool p(string folder)
+		private bool ImportRecordFromFolder(string folder)
 		{
 			bool succeeded = false;
 			// An empty folder counts as success with nothing to do. Directory.GetFiles throws if

@@ -23,7 +23,7 @@ namespace EvviZo
 			return value == null || Information.IsDBNull(value);
 		}
 
-		private void hD()
+		private void RestorePcKarteDatabase()
 		{
 			try
 			{
@@ -84,7 +84,7 @@ namespace EvviZo
 			}
 		}
 
-		private void wd(SqlCommand cmdBM)
+		private void CreateInOutKbnTable(SqlCommand cmdBM)
 		{
 			try
 			{
@@ -112,7 +112,7 @@ namespace EvviZo
 			}
 		}
 
-		private void ws(SqlCommand cmdBM)
+		private void CreateOpeKbnTable(SqlCommand cmdBM)
 		{
 			try
 			{
@@ -152,7 +152,7 @@ namespace EvviZo
 		}
 
 		//BM連携設定
-		private void wz(SqlCommand cmdBM)
+		private void SyncBmStaffSettings(SqlCommand cmdBM)
 		{
 			try
 			{
@@ -301,7 +301,7 @@ namespace EvviZo
 		}
 
 		//随時処理
-		private void hR()
+		private void RestorePcKarteDatabaseOrThrow()
 		{
 			try
 			{
@@ -360,7 +360,7 @@ namespace EvviZo
 			}
 		}
 
-		private void hV()
+		private void ClearVisitingFlags()
 		{
 			try
 			{
@@ -427,7 +427,7 @@ namespace EvviZo
 			}
 		}
 
-		private void wq(SqlCommand cmdBM)
+		private void CreateOwnerNoTable(SqlCommand cmdBM)
 		{
 			try
 			{
@@ -465,7 +465,7 @@ namespace EvviZo
 			}
 		}
 
-		private void wK(SqlCommand cmdBM)
+		private void CreateKaikeiKbnTable(SqlCommand cmdBM)
 		{
 			try
 			{
@@ -493,7 +493,7 @@ namespace EvviZo
 			}
 		}
 
-		private bool wJ()
+		private bool CheckFacilityMasterLimits()
 		{
 			bool blnBuyoRet = true;
 

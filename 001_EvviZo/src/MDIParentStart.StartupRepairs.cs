@@ -20,7 +20,7 @@ namespace EvviZo
         /// fixed order: a server or client tag, edition, install folder, user ID, version, and
         /// encrypted connection data. Readers depend on this order.
         /// </summary>
-        private void xdn()
+        private void WriteInformationFile()
         {
             string path = Path.GetFullPath((string)g.kk.achp());
 
@@ -152,7 +152,7 @@ namespace EvviZo
         /// サーバー用DBの初期化
         /// </summary>
         /// <remarks></remarks>
-        private void h7()
+        private void InitializeServerDatabase()
         {
             // Upgrades touch the shared database, so only the server installation runs them;
             // client installations skip straight to the two steps that always run.
@@ -161,14 +161,14 @@ namespace EvviZo
                 // Trial editions never reset the ND master data, even when w.ClinicSettings.d() is true.
                 if (w.ClinicSettings.d() == true && _productKind != w.ac.ProductType.Trial)
                 {
-                    hW();
+                    ReloadNdMasterData();
                 }
 
                 // These steps run in a fixed sequence on every server start, so each one has to be
-                // safe to run again; hh and he check a marker first and return early once their
+                // safe to run again; RepairSalesRows and RepairPetRecords check a marker first and return early once their
                 // repair is recorded.
-                hh();
-                he();
+                RepairSalesRows();
+                RepairPetRecords();
                 ExecuteSettingSql();
                 UpdateBloodExamInfoIDS();
                 UpdateInsPlanIDS();
@@ -178,23 +178,23 @@ namespace EvviZo
                 ApplySetuyakuUpdate();
                 ClearYoubiValue();
                 ImportToDatabase();
-                xdh();
+                CopyLogoFile();
                 SyncSpecData();
                 SyncPetSpecData();
-                hE();
-                hS();
-                h2();
-                Wk();
+                FixServerDbAccess();
+                FixServerDbAccess2();
+                RunInsurancePlanTypeCorrection();
+                StoreServerMachineId();
                 EmptyUpdate();
             }
 
             // These two steps run on every installation, server or not, and always after any
             // upgrades.
-            Wn();
+            RegisterPcNickname();
             InitPetSysMonitor();
         }
 
-        private void hW()
+        private void ReloadNdMasterData()
         {
             // NDマスターデータをデータベースから再セット
             if (w.ClinicSettings.xip())
@@ -240,7 +240,7 @@ namespace EvviZo
         /// named by w.ac.M is listed, and result2 records whether the stored value under key
         /// w.ac.w9 reads as true.
         /// </summary>
-        private void hh()
+        private void RepairSalesRows()
         {
             string stockbp = w.ac.M;
 
@@ -467,10 +467,10 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// One-time repair of patient records with the same marker scheme as hh, keyed by w.ac.E.
+        /// One-time repair of patient records with the same marker scheme as RepairSalesRows, keyed by w.ac.E.
         /// It has two passes, and each pass runs in its own transaction.
         /// </summary>
-        private void he()
+        private void RepairPetRecords()
         {
             string stockbp = w.ac.E;
 

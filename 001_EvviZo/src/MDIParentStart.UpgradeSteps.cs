@@ -4,7 +4,7 @@ namespace EvviZo
 {
 	public partial class MDIParentStart
 	{
-		// Steps the pieces call (UpgradeDatabase, hD, ImportToDatabase, EnsureCommonTables, EnsureExtendedTables)
+		// Steps the pieces call (UpgradeDatabase, RestorePcKarteDatabase, ImportToDatabase, EnsureCommonTables, EnsureExtendedTables)
 		// whose statements the program does not hold: they leave the database as it is.
 		private void wy(SqlCommand command)
 		{

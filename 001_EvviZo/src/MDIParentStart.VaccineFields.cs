@@ -12,7 +12,7 @@ namespace EvviZo {
     public partial class MDIParentStart : System.Windows.Forms.Form {
         #region プライベート メソッド
 
-        private static void xdr(SqlCommand command) {
+        private static void AddVaccineColumns(SqlCommand command) {
             try {
                 /// ワクチンマスタテーブルの存在チェック 
                 command.CommandText = (string)g.kk.abqo() + ac.d + (string)g.kk.yqa();
@@ -113,7 +113,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xds(SqlCommand command) {
+        private static void AddPatientIdColumn(SqlCommand command) {
             try {
                 command.CommandText = (string)g.kk.abqo() + ac.y + (string)g.kk.yqa();
                 command.ExecuteNonQuery();
@@ -144,7 +144,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdt(SqlCommand command) {
+        private static void AddPetConsentAgeColumns(SqlCommand command) {
             try {
                 /// ペットデータマスタテーブルの存在チェック 
                 command.CommandText = (string)g.kk.abqo() + ac.d + (string)g.kk.yqa();
@@ -179,7 +179,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdu(SqlCommand command) {
+        private static void UpdateVaccineMasterColumn(SqlCommand command) {
             try {
                 command.CommandText = (string)g.kk.abqo() + ac.y + (string)g.kk.yqa();
                 command.ExecuteNonQuery();
@@ -219,7 +219,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdv(SqlCommand command) {
+        private static void UpdatePetDataColumn(SqlCommand command) {
             try {
                 /// ペットデータマスタテーブルの存在チェック 
                 command.CommandText = (string)g.kk.abqo() + ac.d + (string)g.kk.yqa();
@@ -257,7 +257,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdw(SqlCommand command) {
+        private static void AddBackColorColumns(SqlCommand command) {
             try {
                 command.CommandText = (string)g.kk.abqo() + ac.d + (string)g.kk.yqa();
                 command.ExecuteNonQuery();
@@ -284,7 +284,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdx(SqlCommand command) {
+        private static void AddInsMailAttributeColumn(SqlCommand command) {
             try {
                 command.CommandText = (string)g.kk.abqo() + ac.y + (string)g.kk.yqa();
                 command.ExecuteNonQuery();
@@ -315,7 +315,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdy(SqlCommand command) {
+        private static void AddSysCoordinateColumn(SqlCommand command) {
             try {
                 /// システム座標テーブルの存在チェック 
                 command.CommandText = (string)g.kk.abqo() + ac.y + (string)g.kk.yqa();
@@ -354,7 +354,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xea(SqlCommand command) {
+        private static void AddPdfFaxMailColumns(SqlCommand command) {
             try {
                 command.CommandText = (string)g.kk.abqo() + ac.y + (string)g.kk.yqa();
                 command.ExecuteNonQuery();
@@ -431,7 +431,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xdh() {
+        private static void CopyLogoFile() {
             try {
                 ///システムフォルダのロゴファイルをチェックしなければ取り込む
                 string defaultPath = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location) + (string)g.kk.acnl();
@@ -469,7 +469,7 @@ namespace EvviZo {
             }
         }
 
-        private static void xec(SqlCommand command) {
+        private static void AddExamCenterCodeColumn(SqlCommand command) {
             try {
                 command.CommandText = (string)g.kk.abqo() + ac.d + (string)g.kk.yqa();
                 command.ExecuteNonQuery();

@@ -304,7 +304,7 @@ namespace EvviZo
                             sqlCommand.CommandText = (string)ResourceStrings.yyl() + AppConfig.ws + (string)ResourceStrings.yqa();
                             sqlCommand.ExecuteNonQuery();
                             BuildInsertCommand(sqlCommand, table);
-                            wz(sqlCommand);
+                            SyncBmStaffSettings(sqlCommand);
                             sqlCommand.Transaction.Commit();
                         }
                         result = true;

@@ -1,7 +1,7 @@
 namespace w
 {
     // The customer record the main window keeps for the customer it has open (MDIParentStart._session), filled
-    // from the customer table by MDIParentStart.wa; the customer screen copies it (mw).
+    // from the customer table by MDIParentStart.LoadCustomerRecord; the customer screen copies it (mw).
     internal partial class CustomerRecord
     {
         internal int me;
