@@ -44,7 +44,7 @@ namespace EvviZo {
 			System.Exception rowException;
 			string[] parts;
 			try {
-				this.rdd = null;
+				this.builder = null;
 				book = new C1.C1Excel.C1XLBook();
 				
 				sheet = book.Sheets[0];
@@ -155,17 +155,17 @@ namespace EvviZo {
 		}
 		private void AppendErrorLog(string text)
 		{
-			if (this.rdd == null) {
-				this.rdd = new System.Text.StringBuilder();
+			if (this.builder == null) {
+				this.builder = new System.Text.StringBuilder();
 			}
-			this.rdd.Append(text);
+			this.builder.Append(text);
 		}
 		private void FlushErrorLog()
 		{
-			if (this.rdd != null) {
-				global::w.EtcFunction.xho(this.rdd.ToString());
-				this.rdd.Clear();
-				this.rdd = null;
+			if (this.builder != null) {
+				global::w.EtcFunction.xho(this.builder.ToString());
+				this.builder.Clear();
+				this.builder = null;
 			}
 		}
 		private bool CheckCode(string code)
@@ -202,8 +202,8 @@ namespace EvviZo {
 			internal static void DisposeForm(object form , bool disposing)
 			{
 				try {
-					if (disposing && ((FormSpreadsheet)form).qsm != null) {
-						((FormSpreadsheet)form).qsm.Dispose();
+					if (disposing && ((FormSpreadsheet)form).components != null) {
+						((FormSpreadsheet)form).components.Dispose();
 					}
 				} finally {
 					((FormSpreadsheet)form).BaseDispose(disposing);
@@ -212,33 +212,33 @@ namespace EvviZo {
 			
 			internal static global::EvviZo.FormCalendar GetCalendar(object form )
 			{
-				return ((global::EvviZo.FormSpreadsheet)form).rat;
+				return ((global::EvviZo.FormSpreadsheet)form)._frm_calendar;
 			}
 			
 			internal static void SetCalendar(object form , global::EvviZo.FormCalendar value)
 			{
 				System.Windows.Forms.FormClosingEventHandler closingHandler = new System.Windows.Forms.FormClosingEventHandler(((FormSpreadsheet)form).O);
-				System.Windows.Forms.FormClosedEventHandler closedHandler = new System.Windows.Forms.FormClosedEventHandler(((FormSpreadsheet)form).rde);
-				if (((FormSpreadsheet)form).rat != null) {
-					((FormSpreadsheet)form).rat.FormClosing -= closingHandler;
-					((FormSpreadsheet)form).rat.FormClosed -= closedHandler;
+				System.Windows.Forms.FormClosedEventHandler closedHandler = new System.Windows.Forms.FormClosedEventHandler(((FormSpreadsheet)form).closeDateButton);
+				if (((FormSpreadsheet)form)._frm_calendar != null) {
+					((FormSpreadsheet)form)._frm_calendar.FormClosing -= closingHandler;
+					((FormSpreadsheet)form)._frm_calendar.FormClosed -= closedHandler;
 				}
 				
-				((FormSpreadsheet)form).rat = value;
+				((FormSpreadsheet)form)._frm_calendar = value;
 				
-				if (((FormSpreadsheet)form).rat != null) {
-					((FormSpreadsheet)form).rat.FormClosing += closingHandler;
-					((FormSpreadsheet)form).rat.FormClosed += closedHandler;
+				if (((FormSpreadsheet)form)._frm_calendar != null) {
+					((FormSpreadsheet)form)._frm_calendar.FormClosing += closingHandler;
+					((FormSpreadsheet)form)._frm_calendar.FormClosed += closedHandler;
 				}
 			}
 			
 			internal static void AddHidingHandler(object form , global::EvviZo.FormSpreadsheet.FormHidingEventHandler handler)
 			{
-				((FormSpreadsheet)form).rbc = (FormSpreadsheet.FormHidingEventHandler)System.Delegate.Combine(((FormSpreadsheet)form).rbc, handler);
+				((FormSpreadsheet)form).FormHidingEvent = (FormSpreadsheet.FormHidingEventHandler)System.Delegate.Combine(((FormSpreadsheet)form).FormHidingEvent, handler);
 			}
 			internal static void RemoveHidingHandler(object form , global::EvviZo.FormSpreadsheet.FormHidingEventHandler handler)
 			{
-				((FormSpreadsheet)form).rbc = (FormSpreadsheet.FormHidingEventHandler)System.Delegate.Remove(((FormSpreadsheet)form).rbc, handler);
+				((FormSpreadsheet)form).FormHidingEvent = (FormSpreadsheet.FormHidingEventHandler)System.Delegate.Remove(((FormSpreadsheet)form).FormHidingEvent, handler);
 			}
 			
 			internal static int GetSheetRowCount(object form )
@@ -247,31 +247,31 @@ namespace EvviZo {
 			
 			internal static global::EvviZo.DropDownItems GetDropDownItems(object form )
 			{
-				return ((global::EvviZo.FormSpreadsheet)form).rbz;
+				return ((global::EvviZo.FormSpreadsheet)form)._frm_item;
 			}
 			
 			internal static void SetDropDownItems(object form , global::EvviZo.DropDownItems value)
 			{
 				System.Windows.Forms.FormClosedEventHandler closedHandler = new System.Windows.Forms.FormClosedEventHandler(((FormSpreadsheet)form).a);
-				if (((FormSpreadsheet)form).rbz != null) {
-					((FormSpreadsheet)form).rbz.FormClosed -= closedHandler;
+				if (((FormSpreadsheet)form)._frm_item != null) {
+					((FormSpreadsheet)form)._frm_item.FormClosed -= closedHandler;
 				}
 				
-				((FormSpreadsheet)form).rbz = value;
+				((FormSpreadsheet)form)._frm_item = value;
 				
-				if (((FormSpreadsheet)form).rbz != null) {
-					((FormSpreadsheet)form).rbz.FormClosed += closedHandler;
+				if (((FormSpreadsheet)form)._frm_item != null) {
+					((FormSpreadsheet)form)._frm_item.FormClosed += closedHandler;
 				}
 			}
 			
 			internal static global::EvviZo.DialogPrintSettingSpreadSheet GetPrintSettings(object form )
 			{
-				return ((global::EvviZo.FormSpreadsheet)form).rcy;
+				return ((global::EvviZo.FormSpreadsheet)form)._frm_prtsetting;
 			}
 			
 			internal static void SetPrintSettings(object form , global::EvviZo.DialogPrintSettingSpreadSheet value)
 			{
-				((FormSpreadsheet)form).rcy = value;
+				((FormSpreadsheet)form)._frm_prtsetting = value;
 			}
 		}
 	}

@@ -2,15 +2,15 @@ namespace EvviZo {
     public partial class FormSpreadsheet {
         private void ExportSummaryToExcel(string fileName, bool useItemList) {
             // With no rows in rbx, the user only gets a message. The method returns before the
-            // cursor changes and before xcv runs.
+            // cursor changes and before FlushErrorLog runs.
             if (rbx.Rows.Count == 0) {
                 System.Windows.Forms.MessageBox.Show((string)global::g.kk.aedo(), (string)global::g.kk.aedp(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk);
                 return;
             }
             this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
             try {
-                // rdd is cleared at the start of every export, even if the export later fails.
-                rdd = null;
+                // builder is cleared at the start of every export, even if the export later fails.
+                builder = null;
                 C1.C1Excel.C1XLBook book = new C1.C1Excel.C1XLBook();
                 C1.C1Excel.XLSheet sheet = book.Sheets[0];
                 // Both styles use the same font and size and differ only in their format string.
@@ -121,7 +121,7 @@ namespace EvviZo {
                                 ex.StackTrace,
                                 (string)global::g.kk.ypq()};
                         string errorText = string.Concat(errorParts);
-                        wi(errorText);
+                        AppendErrorLog(errorText);
                         Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                     }
                 }
@@ -132,16 +132,16 @@ namespace EvviZo {
                 sheet[row, 0].Value = global::g.kk.aedx();
                 sheet[row, 0].Style = textStyle;
                 int tableFirst = 0;
-                int tableLast = (rby.Length - 1);
+                int tableLast = (sectionTitles.Length - 1);
                 for (int tableIndex = tableFirst; (tableIndex <= tableLast); tableIndex = (tableIndex + 1)) {
                     // The wait cursor is set again for each section. DoEvents in the item-list
                     // branch lets pending UI messages run between lines, so the cursor could
                     // change in the meantime.
                     this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                    // Section numbers passed to x and a start at 1, so that index 0 of rby maps to
+                    // Section numbers passed to x and a start at 1, so that index 0 of sectionTitles maps to
                     // section 1.
                     int tableNo = (tableIndex + 1);
-                    string tableTitle = rby[tableIndex];
+                    string tableTitle = sectionTitles[tableIndex];
                     // Each section is written in one of two forms. Without the item list, it is a
                     // DataTable with the same date/pair/total layout as the summary. With the item
                     // list, it is a list of string arrays written cell by cell.
@@ -222,7 +222,7 @@ namespace EvviZo {
                                         ex.StackTrace,
                                         (string)global::g.kk.ypq()};
                                 string tableErrorText = string.Concat(tableErrorParts);
-                                wi(tableErrorText);
+                                AppendErrorLog(tableErrorText);
                                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                             }
                         }
@@ -294,20 +294,20 @@ namespace EvviZo {
                         ex.StackTrace,
                         (string)global::g.kk.ypq()};
                 string saveErrorText = string.Concat(saveErrorParts);
-                wi(saveErrorText);
+                AppendErrorLog(saveErrorText);
                 System.Windows.Forms.MessageBox.Show(ex.Message, (string)global::g.kk.aebw(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             finally {
                 this.Cursor = System.Windows.Forms.Cursors.Default;
             }
-            // xcv runs after both a successful and a failed export, but not when the early
+            // FlushErrorLog runs after both a successful and a failed export, but not when the early
             // empty-data return is taken.
-            this.xcv();
+            this.FlushErrorLog();
         }
         /// <summary>
         /// This exports the single table rca. It uses the summary layout without any sections, with
-        /// the title taken from rcc.
+        /// the title taken from outputTitle.
         /// </summary>
         private void ExportTableToExcel(string fileName) {
             if ((rca.Rows.Count == 0)) {
@@ -316,7 +316,7 @@ namespace EvviZo {
             }
             // Unlike the summary export, this method never sets the wait cursor.
             try {
-                rdd = null;
+                builder = null;
                 C1.C1Excel.C1XLBook book = new C1.C1Excel.C1XLBook();
                 C1.C1Excel.XLSheet sheet = book.Sheets[0];
                 C1.C1Excel.XLStyle textStyle = new C1.C1Excel.XLStyle(book);
@@ -327,8 +327,8 @@ namespace EvviZo {
                 numberStyle.Font = new System.Drawing.Font((string)global::g.kk.yge(), 10f);
                 int columnCount = rca.Columns.Count;
                 int row = 0;
-                // Row 0 holds the title rcc, and only column 0 is styled.
-                sheet[row, 0].Value = rcc;
+                // Row 0 holds the title outputTitle, and only column 0 is styled.
+                sheet[row, 0].Value = outputTitle;
                 sheet[row, 0].Style = textStyle;
                 row = (row + 1);
                 int headerFirst = 0;
@@ -409,7 +409,7 @@ namespace EvviZo {
                                 ex.StackTrace,
                                 (string)global::g.kk.ypq()};
                         string errorText = string.Concat(errorParts);
-                        wi(errorText);
+                        AppendErrorLog(errorText);
                         Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                     }
                 }
@@ -426,20 +426,20 @@ namespace EvviZo {
                         ex.StackTrace,
                         (string)global::g.kk.ypq()};
                 string saveErrorText = string.Concat(saveErrorParts);
-                wi(saveErrorText);
+                AppendErrorLog(saveErrorText);
                 System.Windows.Forms.MessageBox.Show(ex.Message, (string)global::g.kk.aebw(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
-            this.xcv();
+            this.FlushErrorLog();
         }
         /// <summary>
-        /// This writes a list of string arrays under the title rcc. There is no empty check: an
+        /// This writes a list of string arrays under the title outputTitle. There is no empty check: an
         /// empty list still saves a workbook containing only the title. A null list throws inside
         /// the try and is logged.
         /// </summary>
         private void ExportListToExcel(string fileName, System.Collections.Generic.List<string[]> lines) {
             try {
-                rdd = null;
+                builder = null;
                 C1.C1Excel.C1XLBook book = new C1.C1Excel.C1XLBook();
                 C1.C1Excel.XLSheet sheet = book.Sheets[0];
                 C1.C1Excel.XLStyle textStyle = new C1.C1Excel.XLStyle(book);
@@ -449,7 +449,7 @@ namespace EvviZo {
                 numberStyle.Format = (string)global::g.kk.ylh();
                 numberStyle.Font = new System.Drawing.Font((string)global::g.kk.yge(), 10f);
                 int row = 0;
-                sheet[row, 0].Value = rcc;
+                sheet[row, 0].Value = outputTitle;
                 sheet[row, 0].Style = textStyle;
                 int lineFirst = 0;
                 int lineLast = (lines.Count - 1);
@@ -505,7 +505,7 @@ namespace EvviZo {
                                 ex.StackTrace,
                                 (string)global::g.kk.ypq()};
                         string errorText = string.Concat(errorParts);
-                        wi(errorText);
+                        AppendErrorLog(errorText);
                         Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                     }
                 }
@@ -523,7 +523,7 @@ namespace EvviZo {
                         ex.StackTrace,
                         (string)global::g.kk.ypq()};
                 string saveErrorText = string.Concat(saveErrorParts);
-                wi(saveErrorText);
+                AppendErrorLog(saveErrorText);
                 System.Windows.Forms.MessageBox.Show(ex.Message, (string)global::g.kk.aebw(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }

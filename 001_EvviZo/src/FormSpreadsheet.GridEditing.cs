@@ -38,14 +38,14 @@ namespace EvviZo
             // Resets all gradient button colors before marking the clicked one, so that only one
             // button shows as focused.
             GradButton.btnResetColor();
-            if (rav != null)
+            if (focusedButton != null)
             {
                 // Returns the previously focused button to its default visual-style background.
-                rav.UseVisualStyleBackColor = true;
+                focusedButton.UseVisualStyleBackColor = true;
             }
-            rav = (Button)sender;
+            focusedButton = (Button)sender;
             // Semi-transparent red (alpha 110) marks the focused button.
-            rav.BackColor = Color.FromArgb(110, 255, 0, 0);
+            focusedButton.BackColor = Color.FromArgb(110, 255, 0, 0);
         }
 
 
@@ -77,8 +77,8 @@ namespace EvviZo
                     _flex.Row = 3;
                     // This sets Style rather than StyleNew, the same property flex1_AfterEdit
                     // later resets when the highlight moves on.
-                    _flex.Rows[2].Style.BackColor = rah;
-                    _flex.Rows[3].Style.BackColor = rah;
+                    _flex.Rows[2].Style.BackColor = currentPairColor;
+                    _flex.Rows[3].Style.BackColor = currentPairColor;
                 }
             }
             catch (Exception ex)
@@ -178,8 +178,8 @@ namespace EvviZo
 
                         // Highlight the new pair: for an odd new row the pair is the row above it
                         // and the row itself.
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = currentPairColor;
                     }
                     // 時刻部分に移動した時、背景色を元に戻す
                     if (e.NewRange.r1 % 2 == 0)
@@ -196,10 +196,10 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1 - 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
                         // 編集後の位置
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
                         // For an even new row the pair is the row itself and the row below, so
                         // this indexes r1 + 1 and throws if the new row is the last row.
-                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = currentPairColor;
                     }
                 }
 
@@ -219,8 +219,8 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1].Style.BackColor = argspread.Styles.Normal.BackColor;
                             argspread.Rows[e.OldRange.r1 - 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = currentPairColor;
                     }
                     // 時刻部分に移動した時、背景色を元に戻す
                     if (e.NewRange.r1 % 2 == 0)
@@ -237,8 +237,8 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1 - 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
                         // 編集後の位置
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = currentPairColor;
                     }
                 }
                 // 時刻行にいるとき
@@ -260,8 +260,8 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1 + 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
 
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = currentPairColor;
                     }
                     // 時刻行に移動した時、背景色を元に戻す（1行下に移動）
                     if (e.NewRange.r1 % 2 == 0)
@@ -276,8 +276,8 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1].Style.BackColor = argspread.Styles.Normal.BackColor;
                             argspread.Rows[e.OldRange.r1 + 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = currentPairColor;
                     }
                 }
                 // 時刻行にいるとき(上下移動）
@@ -297,8 +297,8 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1 + 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
 
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 - 1].Style.BackColor = currentPairColor;
                     }
                     // 時刻行に移動した時、背景色を元に戻す
                     if (e.NewRange.r1 % 2 == 0)
@@ -313,8 +313,8 @@ namespace EvviZo
                             argspread.Rows[e.OldRange.r1].Style.BackColor = argspread.Styles.Normal.BackColor;
                             argspread.Rows[e.OldRange.r1 + 1].Style.BackColor = argspread.Styles.Normal.BackColor;
                         }
-                        argspread.Rows[e.NewRange.r1].Style.BackColor = rah;
-                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = rah;
+                        argspread.Rows[e.NewRange.r1].Style.BackColor = currentPairColor;
+                        argspread.Rows[e.NewRange.r1 + 1].Style.BackColor = currentPairColor;
                     }
                 }
 
@@ -434,7 +434,7 @@ namespace EvviZo
             TextBox tbox = (TextBox)sender;
             // Keeps the text as it was on entry, so later code can compare against the value
             // before editing.
-            rbe = tbox.Text;
+            textBeforeEdit = tbox.Text;
         }
 
         private void non_flexGrid_MouseDown(object sender, MouseEventArgs e)

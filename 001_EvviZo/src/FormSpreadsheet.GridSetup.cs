@@ -31,7 +31,7 @@ namespace EvviZo {
                 DialogDefault dialog = new DialogDefault(msg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 dialog.ShowDialog(this);
                 txbYyyyMm.Focus();
-                txbYyyyMm.Text = rbe;
+                txbYyyyMm.Text = textBeforeEdit;
                 return;
             }
         }
@@ -53,7 +53,7 @@ namespace EvviZo {
                 if (e.Row % 2 == 0) {
                     if (Operators.CompareString(flexGrid.Cols[e.Col].Name, (string)global::g.kk.yjk(), false) == 0 &&
                         Conversions.ToInteger(global::w.EtcFunction.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
-                        e.Style = flexGrid.Styles[rae];
+                        e.Style = flexGrid.Styles[StyleTotalHeader2];
                     }
                 }
                 else {
@@ -65,24 +65,24 @@ namespace EvviZo {
                             int UTIWAKE = Conversions.ToInteger(global::w.EtcFunction.CastNumericFromCurrencyStr(Conversions.ToString(item)));
 
                             if (UTIWAKE > 0) {
-                                e.Style = flexGrid.Styles[raa];
+                                e.Style = flexGrid.Styles[StylePanelBack];
                             }
                             else if (UTIWAKE < 0) {
-                                e.Style = flexGrid.Styles[rab];
+                                e.Style = flexGrid.Styles[StyleMonthBorder];
                             }
                         }
                     }
                     else if (Operators.CompareString(cname1, (string)global::g.kk.yjg(), false) == 0 ||
                         Operators.CompareString(cname1, (string)global::g.kk.yjq(), false) == 0) {
-                        e.Style = flexGrid.Styles[rac];
+                        e.Style = flexGrid.Styles[StyleMonthBorderFooter];
                     }
                 }
             }
             else if (Conversions.ToBoolean(flexGrid[e.Row, (string)global::g.kk.afcn()])) {
-                e.Style = flexGrid.Styles[rdc];
+                e.Style = flexGrid.Styles[OutputStartFormat];
             }
             else {
-                e.Style = flexGrid.Styles[rad];
+                e.Style = flexGrid.Styles[StyleTotalHeader1];
             }
         }
 
@@ -91,7 +91,7 @@ namespace EvviZo {
 
             if (e.Row == 1) {
                 if ((e.Col == 3 | e.Col == 5)) {
-                    e.Style = FGrid.Styles[raf];
+                    e.Style = FGrid.Styles[StyleType];
                 }
             }
         }
@@ -113,7 +113,7 @@ namespace EvviZo {
 
             if (Operators.CompareString(cname, (string)global::g.kk.aeev(), false) == 0) {
                 if (Conversions.ToInteger(global::w.EtcFunction.CastNumericFromCurrencyStr(flexGrid[e.Row, e.Col].ToString().Replace((string)global::g.kk.yzd(), ""))) != 0) {
-                    e.Style = flexGrid.Styles[rag];
+                    e.Style = flexGrid.Styles[StyleInfo];
                 }
             }
 
@@ -155,12 +155,12 @@ namespace EvviZo {
         private void ButtonMode_GotFocus(object sender, EventArgs e) {
             global::w.EtcFunction.h();
 
-            if (raw != null) {
-                raw.UseVisualStyleBackColor = true;
+            if (modeButton != null) {
+                modeButton.UseVisualStyleBackColor = true;
             }
 
-            raw = (Button)sender;
-            raw.BackColor = Color.FromArgb(110, 255, 0, 0);
+            modeButton = (Button)sender;
+            modeButton.BackColor = Color.FromArgb(110, 255, 0, 0);
         }
 
         private void btn_MouseLeave(object sender, EventArgs e) {
@@ -175,7 +175,7 @@ namespace EvviZo {
             C1.Win.C1FlexGrid.C1FlexGrid flexGrid = (C1.Win.C1FlexGrid.C1FlexGrid)sender;
 
             if (e.Row == 0 && e.Col == 1 && rcd) {
-                e.Style = flexGrid.Styles[ran];
+                e.Style = flexGrid.Styles[StyleHeader];
             }
         }
 
@@ -189,7 +189,7 @@ namespace EvviZo {
         /// <param name="e">イベント</param>
         private void prcDateItem_Enter(object sender, EventArgs e) {
             System.Windows.Forms.TextBox dInputItem = (System.Windows.Forms.TextBox)sender;
-            rbe = dInputItem.Text;
+            textBeforeEdit = dInputItem.Text;
             dInputItem.SelectAll();
         }
 
@@ -197,23 +197,23 @@ namespace EvviZo {
         }
 
         private void clearFlags() {
-            rbf = false;
-            rbg = "";
-            rbk = false;
-            rbh = false;
-            rbi = false;
-            rbj = false;
+            isDispCreditCardOnly = false;
+            filterCreditCard = "";
+            isDispExclude = false;
+            filterInsAnicom = false;
+            filterInsIpet = false;
+            filterInsPf = false;
         }
 
         private void btnShosai_GotFocus(object sender, EventArgs e) {
             global::w.EtcFunction.h();
 
-            if (rax != null) {
-                rax.UseVisualStyleBackColor = true;
+            if (detailButton != null) {
+                detailButton.UseVisualStyleBackColor = true;
             }
 
-            rax = (Button)sender;
-            rax.BackColor = Color.FromArgb(110, 255, 0, 0);
+            detailButton = (Button)sender;
+            detailButton.BackColor = Color.FromArgb(110, 255, 0, 0);
         }
 
         private void prepareTables() {
@@ -305,11 +305,11 @@ namespace EvviZo {
 
             if (e.Row == 1) {
                 if (e.Col > 0) {
-                    e.Style = dataGridView.Styles[rao];
+                    e.Style = dataGridView.Styles[StyleFooter];
                 }
             }
             else if ((e.Row / 2) % 2 == 1) {
-                e.Style = dataGridView.Styles[rap];
+                e.Style = dataGridView.Styles[CaptionBeginMonth];
             }
         }
 
@@ -318,8 +318,8 @@ namespace EvviZo {
         /// </summary>
         /// <param name="index"></param>
         private void setupByDispType(int index) {
-            if (rcm == DispDataType.SalesAndWosales) {
-                switch (rcn) {
+            if (dispDataType == DispDataType.SalesAndWosales) {
+                switch (dispSalesType) {
                     case DispSalesType.Both:
                         {
                             rey(index);
@@ -339,8 +339,8 @@ namespace EvviZo {
                         }
                 }
             }
-            else if (rcm == DispDataType.PayAndIns) {
-                switch (rco) {
+            else if (dispDataType == DispDataType.PayAndIns) {
+                switch (dispPayInsType) {
                     case DispPayInsType.Both:
                         {
                             rfb(index);
@@ -397,7 +397,7 @@ namespace EvviZo {
 
         private void prcTxbYyyyMm_Enter(object sender, EventArgs e) {
             System.Windows.Forms.TextBox txbYyyyMm = (System.Windows.Forms.TextBox)sender;
-            rbe = txbYyyyMm.Text;
+            textBeforeEdit = txbYyyyMm.Text;
             txbYyyyMm.SelectAll();
         }
 

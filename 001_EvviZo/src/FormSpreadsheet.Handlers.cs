@@ -64,16 +64,16 @@ namespace EvviZo
 			{
 				order.CheckedChanged += (s, e) => { if (((RadioButton)s).Checked) K(false); };
 			}
-			JoinGraphOption(rbtn_graphtype_bar, () => rcl = GraphType.Bar);
-			JoinGraphOption(rbtn_graphtype_xyplot, () => rcl = GraphType.XYPlot);
-			JoinGraphOption(rbtn_graphdatatype_sales_or_wosales, () => rcm = DispDataType.SalesAndWosales);
-			JoinGraphOption(rbtn_graphdatatype_pay_or_ins, () => rcm = DispDataType.PayAndIns);
-			JoinGraphOption(rbtn_graphdata_sales_and_wosales, () => rcn = DispSalesType.Both);
-			JoinGraphOption(rbtn_graphdata_sales, () => rcn = DispSalesType.Sales);
-			JoinGraphOption(rbtn_graphdata_wosales, () => rcn = DispSalesType.WoSales);
-			JoinGraphOption(rbtn_graphdata_pay_and_ins, () => rco = DispPayInsType.Both);
-			JoinGraphOption(rbtn_graphdata_pay, () => rco = DispPayInsType.Payment);
-			JoinGraphOption(rbtn_graphdata_ins, () => rco = DispPayInsType.Ins);
+			JoinGraphOption(rbtn_graphtype_bar, () => graphType = GraphType.Bar);
+			JoinGraphOption(rbtn_graphtype_xyplot, () => graphType = GraphType.XYPlot);
+			JoinGraphOption(rbtn_graphdatatype_sales_or_wosales, () => dispDataType = DispDataType.SalesAndWosales);
+			JoinGraphOption(rbtn_graphdatatype_pay_or_ins, () => dispDataType = DispDataType.PayAndIns);
+			JoinGraphOption(rbtn_graphdata_sales_and_wosales, () => dispSalesType = DispSalesType.Both);
+			JoinGraphOption(rbtn_graphdata_sales, () => dispSalesType = DispSalesType.Sales);
+			JoinGraphOption(rbtn_graphdata_wosales, () => dispSalesType = DispSalesType.WoSales);
+			JoinGraphOption(rbtn_graphdata_pay_and_ins, () => dispPayInsType = DispPayInsType.Both);
+			JoinGraphOption(rbtn_graphdata_pay, () => dispPayInsType = DispPayInsType.Payment);
+			JoinGraphOption(rbtn_graphdata_ins, () => dispPayInsType = DispPayInsType.Ins);
 			cbbx_graph_range.SelectedIndexChanged += (s, e) => setupByDispType(cbbx_graph_range.SelectedIndex);
 
 			// 未収金・預り金
@@ -371,18 +371,18 @@ namespace EvviZo
 		// companies come from the clinic's settings.
 		private void btn_disp_opt_Click(object sender, EventArgs e)
 		{
-			DialogSpreadSheetFilter dialog = new DialogSpreadSheetFilter(rbf, rbg, rbh, rbi, rbj, rbk, new List<string>(global::w.ClinicSettings.GetCreditCardList()));
+			DialogSpreadSheetFilter dialog = new DialogSpreadSheetFilter(isDispCreditCardOnly, filterCreditCard, filterInsAnicom, filterInsIpet, filterInsPf, isDispExclude, new List<string>(global::w.ClinicSettings.GetCreditCardList()));
 			if (dialog.ShowDialog(this) != DialogResult.OK)
 			{
 				return;
 			}
-			rbf = dialog.m_is_disp_creditcardonly;
-			rbg = dialog.m_filter_cregitcard;
-			rbh = dialog.m_filter_ins_anicom;
-			rbi = dialog.m_filter_ins_ipet;
-			rbj = dialog.m_filter_ins_pf;
-			rbk = dialog.m_is_disp_exclude;
-			lbl_exclude_msg.Visible = rbk;
+			isDispCreditCardOnly = dialog.m_is_disp_creditcardonly;
+			filterCreditCard = dialog.m_filter_cregitcard;
+			filterInsAnicom = dialog.m_filter_ins_anicom;
+			filterInsIpet = dialog.m_filter_ins_ipet;
+			filterInsPf = dialog.m_filter_ins_pf;
+			isDispExclude = dialog.m_is_disp_exclude;
+			lbl_exclude_msg.Visible = isDispExclude;
 			K(false);
 		}
 

@@ -57,7 +57,7 @@ namespace EvviZo
         {
             var text = new StringBuilder();
 
-            text.Append(rcc + (string)global::g.kk.ypq());
+            text.Append(outputTitle + (string)global::g.kk.ypq());
 
             foreach (string[] fields in rows)
             {
@@ -176,7 +176,7 @@ namespace EvviZo
                                         (string)global::g.kk.ypq(), ex.StackTrace, (string)global::g.kk.ypq()
                                     };
                                     string message = string.Concat(parts);
-                                    wi(message);
+                                    AppendErrorLog(message);
 
                                     ProjectData.ClearProjectError();
                                 }
@@ -187,12 +187,12 @@ namespace EvviZo
                             writer.Write((string)global::g.kk.ypq());
                             writer.Write((string)global::g.kk.aedx());
 
-                            int lastSection = rby.Length - 1;
+                            int lastSection = sectionTitles.Length - 1;
 
                             for (int sectionIndex = 0; sectionIndex <= lastSection; sectionIndex++)
                             {
                                 int sectionNumber = sectionIndex + 1;
-                                string sectionTitle = rby[sectionIndex];
+                                string sectionTitle = sectionTitles[sectionIndex];
 
                                 if (!asList)
                                 {
@@ -260,7 +260,7 @@ namespace EvviZo
                                                 (string)global::g.kk.ypq(), ex.StackTrace, (string)global::g.kk.ypq()
                                             };
                                             string message = string.Concat(parts);
-                                            wi(message);
+                                            AppendErrorLog(message);
 
                                             ProjectData.ClearProjectError();
                                         }
@@ -309,7 +309,7 @@ namespace EvviZo
                             (string)global::g.kk.aeib(), ex.Message, (string)global::g.kk.ypq(), ex.StackTrace, (string)global::g.kk.ypq()
                         };
                         string message = string.Concat(parts);
-                        wi(message);
+                        AppendErrorLog(message);
 
                         MessageBox.Show(ex.Message, (string)global::g.kk.aeic(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                         ProjectData.ClearProjectError();
@@ -320,7 +320,7 @@ namespace EvviZo
                     Cursor = Cursors.Default;
                 }
 
-                xcv();
+                FlushErrorLog();
             }
         }
 

@@ -18,18 +18,6 @@ namespace EvviZo
 			set { FormSpreadsheetAccessors.SetCalendar(this, value); }
 		}
 
-		// FormSpreadsheetAccessors.DisposeForm: the container the form disposes.
-		private System.ComponentModel.IContainer qsm
-		{
-			get { return components; }
-		}
-
-		// FormSpreadsheetAccessors.SetCalendar: the calendar's FormClosed handler is closeDateButton.
-		private void rde(object sender, FormClosedEventArgs e)
-		{
-			closeDateButton(sender, e);
-		}
-
 		// FormSpreadsheetAccessors.SetDropDownItems: the item drop-down's FormClosed
 		private void a(object sender, FormClosedEventArgs e)
 		{
@@ -79,15 +67,15 @@ namespace EvviZo
 		}
 
 		// The export's error log under the names out_syna gives it (err_make adds a line, errOutput writes
-		// what was gathered), as wi and xcv of FormSpreadsheet.Names.cs do.
+		// what was gathered), as AppendErrorLog and FlushErrorLog do.
 		private void err_make(string text)
 		{
-			wi(text);
+			AppendErrorLog(text);
 		}
 
 		private void errOutput()
 		{
-			xcv();
+			FlushErrorLog();
 		}
 
 		// ossingetsurvey, ossinsyuka, ossinitb1bymth (writes a table to the export file)

@@ -50,7 +50,7 @@ namespace EvviZo
                         catch (Exception ex)
                         {
                             var msg = (string)kk.aero() + kk.zcy() + Conversions.ToString(cnt + 1) + kk.ypq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
-                            wi(msg);
+                            AppendErrorLog(msg);
                         }
                         Pstream.Write(kk.ypq());
                     }
@@ -67,11 +67,11 @@ namespace EvviZo
             catch (Exception ex)
             {
                 var msg = kk.aerq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
-                wi(msg);
+                AppendErrorLog(msg);
                 MessageBox.Show(ex.Message, kk.aeic(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
 
-            xcv();
+            FlushErrorLog();
         }
 
         private void wL(string filename)
@@ -106,7 +106,7 @@ namespace EvviZo
                         catch (Exception ex)
                         {
                             var msg = (string)kk.aerk() + kk.zcy() + Conversions.ToString(cnt + 1) + kk.ypq() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
-                            wi(msg);
+                            AppendErrorLog(msg);
                         }
                         Pstream.Write(kk.ypq());
                     }
@@ -123,11 +123,11 @@ namespace EvviZo
             catch (Exception ex)
             {
                 var msg = kk.aerm() + ex.Message + kk.ypq() + ex.StackTrace + kk.ypq();
-                wi(msg);
+                AppendErrorLog(msg);
                 MessageBox.Show(ex.Message, kk.aeic(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
 
-            xcv();
+            FlushErrorLog();
         }
 
         private DialogPrintSettingSpreadSheet frm_prtsetting
@@ -415,7 +415,7 @@ namespace EvviZo
             }
 
             if (a(PRT_sett, c1r, 9.9d, 10.9d))
-                global::w.EtcFunction.ShowNotice(kk.ype() + rcc + kk.aeoe());
+                global::w.EtcFunction.ShowNotice(kk.ype() + outputTitle + kk.aeoe());
         }
 
         private void v(DialogPrintSettingSpreadSheet PRT_sett)
@@ -502,7 +502,7 @@ namespace EvviZo
         private void rgq(object sender, EventArgs e)
         {
             var obj = (TextBox)sender;
-            rbe = obj.Text;
+            textBeforeEdit = obj.Text;
         }
 
         private void rgr(object sender, EventArgs e)
@@ -514,14 +514,14 @@ namespace EvviZo
                 if (global::w.EtcFunction.a(obj.Text, ref err))
                 {
                     obj.Text = Conversions.ToDate(obj.Text).ToString(kk.ydn());
-                    rbe = "";
+                    textBeforeEdit = "";
                 }
                 else
                 {
                     var frm = new DialogDefault(err, kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     frm.ShowDialog(this);
-                    obj.Text = rbe;
-                    rbe = "";
+                    obj.Text = textBeforeEdit;
+                    textBeforeEdit = "";
                     obj.Focus();
                 }
             }
@@ -539,7 +539,7 @@ namespace EvviZo
             }
             else if (!obj[e.Row, kk.aeio()].Equals(""))
             {
-                e.Style = obj.Styles[raq];
+                e.Style = obj.Styles[CaptionEndMonth];
             }
         }
 
@@ -562,7 +562,7 @@ namespace EvviZo
 
         private void rgx(object sender, EventArgs e)
         {
-            rbe = ((TextBox)sender).Text;
+            textBeforeEdit = ((TextBox)sender).Text;
         }
 
         private void rgy(object sender, EventArgs e)
@@ -574,14 +574,14 @@ namespace EvviZo
                 if (global::w.EtcFunction.a(obj.Text, ref err))
                 {
                     obj.Text = Conversions.ToDate(obj.Text).ToString(kk.ydn());
-                    rbe = "";
+                    textBeforeEdit = "";
                 }
                 else
                 {
                     var frm = new DialogDefault(err, kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     frm.ShowDialog(this);
-                    obj.Text = rbe;
-                    rbe = "";
+                    obj.Text = textBeforeEdit;
+                    textBeforeEdit = "";
                     obj.Focus();
                 }
             }
@@ -599,7 +599,7 @@ namespace EvviZo
                 {
                     if (Conversions.ToBoolean(Operators.ConditionalCompareObjectNotEqual(obj[e.Row, kk.aeio()], "", false)))
                     {
-                        e.Style = obj.Styles[ras];
+                        e.Style = obj.Styles[fixedText];
                     }
                 }
                 catch (Exception)
@@ -611,8 +611,8 @@ namespace EvviZo
         private void a(object sender, ReportEventArgs e)
         {
             var strは = kk.aein() + e.Exception.Message + Enum.GetName(typeof(SectionTypeEnum), e.Section) + kk.xtr() + e.Text + kk.ypq();
-            wi(strは);
-            xcv();
+            AppendErrorLog(strは);
+            FlushErrorLog();
         }
 
         private void rhd(object sender, EventArgs e)

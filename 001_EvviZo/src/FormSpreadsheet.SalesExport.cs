@@ -34,9 +34,9 @@ namespace EvviZo
 
             try
             {
-                // rdd is cleared before writing starts, so later code never sees a value left from
+                // builder is cleared before writing starts, so later code never sees a value left from
                 // an earlier run.
-                rdd = null;
+                builder = null;
                 using (var strfs = new StreamWriter(pgss, false, Encoding.GetEncoding(Resources.CPCODE_SJIS)))
                 {
                     strfs.Write(Resources.SPREADSHEET_0002);
@@ -71,9 +71,9 @@ namespace EvviZo
                     {
                         strfs.Write(Resources.SPREADSHEET_0029);
                     }
-                    // The two rbk header cells are matched by the two rbk cells written per row.
+                    // The two isDispExclude header cells are matched by the two isDispExclude cells written per row.
                     // Add or remove them together.
-                    if (rbk)
+                    if (isDispExclude)
                     {
                         strfs.Write(Resources.SPREADSHEET_0030);
                         strfs.Write(Resources.SPREADSHEET_0031);
@@ -176,7 +176,7 @@ namespace EvviZo
                             strfs.Write(Resources.SPREADSHEET_0016 + Conversions.ToString(currentDataRow[Resources.SPREADSHEET_0064]) + Resources.SPREADSHEET_0019);
                             strfs.Write(Resources.SPREADSHEET_0016 + ((Conversions.ToBoolean(currentDataRow[Resources.SPREADSHEET_0065]) == false) ? Resources.SPREADSHEET_0033 : Resources.SPREADSHEET_0067) + Resources.SPREADSHEET_0019);
                             // The last fixed cell closes with SPREADSHEET_0016 instead of
-                            // SPREADSHEET_0019. This is followed by the optional login and rbk
+                            // SPREADSHEET_0019. This is followed by the optional login and isDispExclude
                             // cells, which bring their own leading separators.
                             strfs.Write(Resources.SPREADSHEET_0016 + ((Conversions.ToBoolean(currentDataRow[Resources.SPREADSHEET_0068]) == false) ? Resources.SPREADSHEET_0033 : Resources.SPREADSHEET_0067) + Resources.SPREADSHEET_0016);
                             if (mGlobal.hasLogin())
@@ -184,9 +184,9 @@ namespace EvviZo
                                 strfs.Write(Resources.SPREADSHEET_0069 + (Information.IsDBNull(currentDataRow[Resources.SPREADSHEET_0070]) ? "" : Conversions.ToString(currentDataRow[Resources.SPREADSHEET_0070])) + Resources.SPREADSHEET_0016);
                             }
 
-                            if (rbk)
+                            if (isDispExclude)
                             {
-                                // The rbk cells start with SPREADSHEET_0071 and only quote the
+                                // The isDispExclude cells start with SPREADSHEET_0071 and only quote the
                                 // second value when it is present. A DBNull value writes the
                                 // SPREADSHEET_0073 placeholder instead.
                                 strfs.Write(Resources.SPREADSHEET_0071 + ((Conversions.ToBoolean(currentDataRow[Resources.SPREADSHEET_0072]) == false) ? Resources.SPREADSHEET_0073 : Resources.SPREADSHEET_0074));
@@ -368,7 +368,7 @@ namespace EvviZo
 
         /// <summary>
         /// Writes the rbx table the same way as ossinitb1table, and then adds one block per
-        /// category name in rby with the item lists that a() returns.
+        /// category name in sectionTitles with the item lists that a() returns.
         /// </summary>
         private void ossinitb1bydate(string pgss)
         {
@@ -453,14 +453,14 @@ namespace EvviZo
                     strftebl.Write(Resources.SPREADSHEET_0131);
 
                     int ndx_fee_cate = 0;
-                    var loopTo = rby.Length - 1;
+                    var loopTo = sectionTitles.Length - 1;
                     for (int ndx_arrcat = 0; ndx_arrcat <= loopTo; ndx_arrcat++)
                     {
                         strftebl.Write(Resources.SPREADSHEET_0040);
-                        // Categories passed to a() are numbered from 1, so rby[0] goes with
+                        // Categories passed to a() are numbered from 1, so sectionTitles[0] goes with
                         // category 1.
                         ndx_fee_cate = ndx_arrcat + 1;
-                        strftebl.Write(rby[ndx_arrcat] + Resources.SPREADSHEET_0040);
+                        strftebl.Write(sectionTitles[ndx_arrcat] + Resources.SPREADSHEET_0040);
                         List<string[]> tarAry = a(ndx_fee_cate, false);
                         foreach (string[] tarTmpAry in tarAry)
                         {

@@ -10,7 +10,7 @@ namespace EvviZo
         private void wV(string f)
         {
             // An empty table shows a message and returns without creating or truncating the file.
-            // xcv is not called on this path, unlike the other exports, which always reach their
+            // FlushErrorLog is not called on this path, unlike the other exports, which always reach their
             // final call.
             if (rca.Rows.Count == 0)
             {
@@ -28,7 +28,7 @@ namespace EvviZo
                     writer = new System.IO.StreamWriter(f, false, System.Text.Encoding.GetEncoding((string)global::g.kk.zcx()));
                     try
                     {
-                        writer.Write(rcc);
+                        writer.Write(outputTitle);
                         writer.Write((string)global::g.kk.ypq());
                         writer.Write((string)global::g.kk.aehu());
                         writer.Write((string)global::g.kk.aehv());
@@ -114,7 +114,7 @@ namespace EvviZo
                                 string rowLabel = (string)global::g.kk.zcy() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(checked(rowIndex + 1));
                                 string[] parts = new string[] { System.Reflection.MethodBase.GetCurrentMethod().Name, (string)global::g.kk.yly(), rowLabel, (string)global::g.kk.ypq(), rowError.Message, (string)global::g.kk.ypq(), rowError.StackTrace, (string)global::g.kk.ypq() };
                                 string message = string.Concat(parts);
-                                wi(message);
+                                AppendErrorLog(message);
                                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                             }
 
@@ -148,13 +148,13 @@ namespace EvviZo
                     System.Exception error = fileError;
                     string[] parts = new string[] { (string)global::g.kk.aesu(), error.Message, (string)global::g.kk.ypq(), error.StackTrace, (string)global::g.kk.ypq() };
                     string message = string.Concat(parts);
-                    wi(message);
+                    AppendErrorLog(message);
                     System.Windows.Forms.MessageBox.Show(error.Message, (string)global::g.kk.aeic(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                     Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
                 }
                 
                 // This runs after both success and a reported failure.
-                xcv();
+                FlushErrorLog();
             }
         }
 
@@ -321,7 +321,7 @@ namespace EvviZo
 							string rowLabel = (string)global::g.kk.zcy() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(checked(rowIndex + 1));
 							string[] parts = new string[] { (string)global::g.kk.aedi(), rowLabel, (string)global::g.kk.ypq(), rowError.Message, (string)global::g.kk.ypq(), rowError.StackTrace, (string)global::g.kk.ypq() };
 							string message = string.Concat(parts);
-							wi(message);
+							AppendErrorLog(message);
 							Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 						}
 
@@ -346,18 +346,18 @@ namespace EvviZo
             catch (System.Exception fileError)
             {
                 // The message box shows only the exception text. The full detail, including the
-                // stack trace, goes to wi.
+                // stack trace, goes to AppendErrorLog.
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(fileError);
                 System.Exception error = fileError;
                 string[] parts = new string[] { (string)global::g.kk.aest(), error.Message, (string)global::g.kk.ypq(), error.StackTrace, (string)global::g.kk.ypq() };
                 string message = string.Concat(parts);
-                wi(message);
+                AppendErrorLog(message);
                 System.Windows.Forms.MessageBox.Show(error.Message, (string)global::g.kk.aeic(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             
             // This runs after both success and failure.
-            xcv();
+            FlushErrorLog();
         }
 
 
@@ -403,7 +403,7 @@ namespace EvviZo
 							string rowLabel = (string)global::g.kk.zcy() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(checked(rowIndex + 1));
 							string[] parts = new string[] { (string)global::g.kk.aerz(), rowLabel, (string)global::g.kk.ypq(), rowError.Message, (string)global::g.kk.ypq(), rowError.StackTrace, (string)global::g.kk.ypq() };
 							string message = string.Concat(parts);
-							wi(message);
+							AppendErrorLog(message);
 							Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 						}
 
@@ -429,12 +429,12 @@ namespace EvviZo
                 System.Exception error = fileError;
                 string[] parts = new string[] { (string)global::g.kk.aesa(), error.Message, (string)global::g.kk.ypq(), error.StackTrace, (string)global::g.kk.ypq() };
                 string message = string.Concat(parts);
-                wi(message);
+                AppendErrorLog(message);
                 System.Windows.Forms.MessageBox.Show(error.Message, (string)global::g.kk.aeic(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             
-            xcv();
+            FlushErrorLog();
         }
 
 
@@ -476,7 +476,7 @@ namespace EvviZo
 							string rowLabel = (string)global::g.kk.zcy() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(checked(rowIndex + 1));
 							string[] parts = new string[] { (string)global::g.kk.aeck(), rowLabel, (string)global::g.kk.ypq(), rowError.Message, (string)global::g.kk.ypq(), rowError.StackTrace, (string)global::g.kk.ypq() };
 							string message = string.Concat(parts);
-							wi(message);
+							AppendErrorLog(message);
 							Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 						}
 
@@ -503,12 +503,12 @@ namespace EvviZo
                 System.Exception error = fileError;
                 string[] parts = new string[] { (string)global::g.kk.aery(), error.Message, (string)global::g.kk.ypq(), error.StackTrace, (string)global::g.kk.ypq() };
                 string message = string.Concat(parts);
-                wi(message);
+                AppendErrorLog(message);
                 System.Windows.Forms.MessageBox.Show(error.Message, (string)global::g.kk.aeic(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             
-            xcv();
+            FlushErrorLog();
         }
 
 
@@ -550,7 +550,7 @@ namespace EvviZo
 							string rowLabel = (string)global::g.kk.zcy() + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(checked(rowIndex + 1));
 							string[] parts = new string[] { (string)global::g.kk.aeru(), rowLabel, (string)global::g.kk.ypq(), rowError.Message, (string)global::g.kk.ypq(), rowError.StackTrace, (string)global::g.kk.ypq() };
 							string message = string.Concat(parts);
-							wi(message);
+							AppendErrorLog(message);
 							Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
 						}
 
@@ -578,13 +578,13 @@ namespace EvviZo
                 System.Exception error = fileError;
                 string[] parts = new string[] { (string)global::g.kk.aerv(), error.Message, (string)global::g.kk.ypq(), error.StackTrace, (string)global::g.kk.ypq() };
                 string message = string.Concat(parts);
-                wi(message);
+                AppendErrorLog(message);
                 System.Windows.Forms.MessageBox.Show(error.Message, (string)global::g.kk.aeic(), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation);
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             
             // This runs after both success and failure.
-            xcv();
+            FlushErrorLog();
         }
     }
 }

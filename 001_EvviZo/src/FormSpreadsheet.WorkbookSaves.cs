@@ -21,8 +21,8 @@ namespace EvviZo
         {
             try
             {
-                // rdd is cleared first, so it is null even when the export fails.
-                rdd = null;
+                // builder is cleared first, so it is null even when the export fails.
+                builder = null;
                 var newInformation = new C1.C1Excel.C1XLBook();
                 var newSheet = newInformation.Sheets[0];
 
@@ -134,7 +134,7 @@ namespace EvviZo
                     {
                         // t + 1 gives the row number counted from one in the log. The loop then
                         // continues, so a bad row leaves a blank line in the sheet.
-                        wi((string)kk.aedi() + (string)kk.zcy() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                        AppendErrorLog((string)kk.aedi() + (string)kk.zcy() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                     }
                 }
                 // The save happens only after every row has been tried. If the path cannot be
@@ -144,12 +144,12 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                wi((string)kk.aedk() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                AppendErrorLog((string)kk.aedk() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                 // The user sees only the message, while the log also gets the stack trace.
                 MessageBox.Show(ex.Message, (string)kk.aebw(), MessageBoxButtons.OK, MessageBoxIcon.Warning);
             }
             // This runs after both success and failure, because every exception is caught above.
-            xcv();
+            FlushErrorLog();
         }
 
         /// <summary>
@@ -159,7 +159,7 @@ namespace EvviZo
         {
             try
             {
-                rdd = null;
+                builder = null;
                 var newInformation = new C1.C1Excel.C1XLBook();
                 var newSheet = newInformation.Sheets[0];
 
@@ -206,7 +206,7 @@ namespace EvviZo
                     }
                     catch (Exception ex)
                     {
-                        wi((string)kk.aecn() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                        AppendErrorLog((string)kk.aecn() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                     }
                 }
                 newInformation.Save(f);
@@ -214,10 +214,10 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                wi((string)kk.aeco() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                AppendErrorLog((string)kk.aeco() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                 MessageBox.Show(ex.Message, (string)kk.aebw(), MessageBoxButtons.OK, MessageBoxIcon.Warning);
             }
-            xcv();
+            FlushErrorLog();
         }
 
         /// <summary>
@@ -227,7 +227,7 @@ namespace EvviZo
         {
             try
             {
-                rdd = null;
+                builder = null;
                 var newInformation = new C1.C1Excel.C1XLBook();
                 var newSheet = newInformation.Sheets[0];
 
@@ -268,7 +268,7 @@ namespace EvviZo
                     }
                     catch (Exception ex)
                     {
-                        wi((string)kk.aeck() + (string)kk.zcy() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                        AppendErrorLog((string)kk.aeck() + (string)kk.zcy() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                     }
                 }
                 newInformation.Save(f);
@@ -276,10 +276,10 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                wi((string)kk.aecm() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                AppendErrorLog((string)kk.aecm() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                 MessageBox.Show(ex.Message, (string)kk.aebw(), MessageBoxButtons.OK, MessageBoxIcon.Warning);
             }
-            xcv();
+            FlushErrorLog();
         }
 
         /// <summary>
@@ -290,7 +290,7 @@ namespace EvviZo
         {
             try
             {
-                rdd = null;
+                builder = null;
                 var newInformation = new C1.C1Excel.C1XLBook();
                 var newSheet = newInformation.Sheets[0];
 
@@ -335,7 +335,7 @@ namespace EvviZo
                     }
                     catch (Exception ex)
                     {
-                        wi((string)kk.aecf() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                        AppendErrorLog((string)kk.aecf() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                     }
                 }
                 newInformation.Save(f);
@@ -344,10 +344,10 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                wi((string)kk.aech() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                AppendErrorLog((string)kk.aech() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                 MessageBox.Show(ex.Message, (string)kk.aebw(), MessageBoxButtons.OK, MessageBoxIcon.Warning);
             }
-            xcv();
+            FlushErrorLog();
         }
 
         /// <summary>
@@ -360,7 +360,7 @@ namespace EvviZo
 
             try
             {
-                rdd = null;
+                builder = null;
                 var newInformation = new C1.C1Excel.C1XLBook();
                 var newSheet = newInformation.Sheets[0];
 
@@ -423,7 +423,7 @@ namespace EvviZo
                     {
                         // Unlike the summary and kind logs, this log message has no kk.zcy between
                         // the prefix and the row number.
-                        wi((string)kk.aeby() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                        AppendErrorLog((string)kk.aeby() + Conversions.ToString(t + 1) + (string)kk.ypq() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                     }
                 }
                 newInformation.Save(f);
@@ -431,10 +431,10 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                wi((string)kk.aeca() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
+                AppendErrorLog((string)kk.aeca() + ex.Message + (string)kk.ypq() + ex.StackTrace + (string)kk.ypq());
                 MessageBox.Show(ex.Message, (string)kk.aebw(), MessageBoxButtons.OK, MessageBoxIcon.Warning);
             }
-            xcv();
+            FlushErrorLog();
         }
     }
 }

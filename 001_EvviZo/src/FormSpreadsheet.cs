@@ -632,7 +632,7 @@ public partial class FormSpreadsheet : System.Windows.Forms.Form
 	/// stay fixed for the life of the form. Until assigned they are the default Color, which is
 	/// empty.
 	/// </summary>
-	private readonly System.Drawing.Color color1;
+	private readonly System.Drawing.Color currentPairColor;
 
 	private readonly System.Drawing.Color color2;
 
@@ -672,11 +672,11 @@ public partial class FormSpreadsheet : System.Windows.Forms.Form
 
 	private System.Windows.Forms.Button button1;
 
-	private System.Windows.Forms.Button button2;
+	private System.Windows.Forms.Button focusedButton;
 
-	private System.Windows.Forms.Button button3;
+	private System.Windows.Forms.Button modeButton;
 
-	private System.Windows.Forms.Button button4;
+	private System.Windows.Forms.Button detailButton;
 
 	/// <summary>
 	/// Plain bool fields start as false when the form is created.
@@ -701,19 +701,19 @@ public partial class FormSpreadsheet : System.Windows.Forms.Form
 	/// </summary>
 	private System.Data.DataTable table1;
 
-	private string text1;
+	private string textBeforeEdit;
 
-	private bool flag5;
+	private bool isDispCreditCardOnly;
 
-	private string text2;
+	private string filterCreditCard;
 
-	private bool flag6;
+	private bool filterInsAnicom;
 
-	private bool flag7;
+	private bool filterInsIpet;
 
-	private bool flag8;
+	private bool filterInsPf;
 
-	private bool flag9;
+	private bool isDispExclude;
 
 	private System.Data.DataTable table2;
 
@@ -747,7 +747,7 @@ public partial class FormSpreadsheet : System.Windows.Forms.Form
 
 	private System.Data.DataTable table7;
 
-	private string[] names1;
+	private string[] sectionTitles;
 
 	/// <summary>
 	/// The dropdown item form is wrapped by a property named frm_item, so the attribute string and
@@ -760,7 +760,7 @@ public partial class FormSpreadsheet : System.Windows.Forms.Form
 
 	private string[] names2;
 
-	private string text4;
+	private string outputTitle;
 
 	private bool flag10;
 

@@ -44,8 +44,8 @@ namespace EvviZo.Tests.Jobs
 				Assert.IsType<TypeInitializationException>(stop.InnerException);
 				Assert.IsType<DialogSpreadSheetFilter>(Assert.Single(closer.Seen));
 			}
-			Assert.Equal(true, Reflect.Get(sheet, "rbk"));
-			Assert.Equal("", Reflect.Get(sheet, "rbg"));
+			Assert.Equal(true, Reflect.Get(sheet, "isDispExclude"));
+			Assert.Equal("", Reflect.Get(sheet, "filterCreditCard"));
 		}
 
 		// 飼主番号: the number given comes back to the day's sheet.
