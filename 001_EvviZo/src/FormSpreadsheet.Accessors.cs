@@ -217,7 +217,7 @@ namespace EvviZo {
 			
 			internal static void SetCalendar(object form , global::EvviZo.FormCalendar value)
 			{
-				System.Windows.Forms.FormClosingEventHandler closingHandler = new System.Windows.Forms.FormClosingEventHandler(((FormSpreadsheet)form).O);
+				System.Windows.Forms.FormClosingEventHandler closingHandler = new System.Windows.Forms.FormClosingEventHandler(((FormSpreadsheet)form).frm_calendar_FormClosing);
 				System.Windows.Forms.FormClosedEventHandler closedHandler = new System.Windows.Forms.FormClosedEventHandler(((FormSpreadsheet)form).closeDateButton);
 				if (((FormSpreadsheet)form)._frm_calendar != null) {
 					((FormSpreadsheet)form)._frm_calendar.FormClosing -= closingHandler;
@@ -252,7 +252,7 @@ namespace EvviZo {
 			
 			internal static void SetDropDownItems(object form , global::EvviZo.DropDownItems value)
 			{
-				System.Windows.Forms.FormClosedEventHandler closedHandler = new System.Windows.Forms.FormClosedEventHandler(((FormSpreadsheet)form).a);
+				System.Windows.Forms.FormClosedEventHandler closedHandler = new System.Windows.Forms.FormClosedEventHandler(((FormSpreadsheet)form).frm_item_FormClosed);
 				if (((FormSpreadsheet)form)._frm_item != null) {
 					((FormSpreadsheet)form)._frm_item.FormClosed -= closedHandler;
 				}

@@ -138,7 +138,7 @@ namespace EvviZo {
                     // branch lets pending UI messages run between lines, so the cursor could
                     // change in the meantime.
                     this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
-                    // Section numbers passed to x and a start at 1, so that index 0 of sectionTitles maps to
+                    // Section numbers passed to GetSectionTable and GetSectionRows start at 1, so that index 0 of sectionTitles maps to
                     // section 1.
                     int tableNo = (tableIndex + 1);
                     string tableTitle = sectionTitles[tableIndex];
@@ -146,7 +146,7 @@ namespace EvviZo {
                     // DataTable with the same date/pair/total layout as the summary. With the item
                     // list, it is a list of string arrays written cell by cell.
                     if ((useItemList == false)) {
-                        System.Data.DataTable table = this.x(tableNo);
+                        System.Data.DataTable table = this.GetSectionTable(tableNo);
                         int tableColumnCount = table.Columns.Count;
                         row = (row + 1);
                         sheet[row, 0].Style = textStyle;
@@ -232,7 +232,7 @@ namespace EvviZo {
                         sheet[row, 0].Value = tableTitle;
                         // The true argument is passed to a unchanged. The returned list may be
                         // empty, in which case only the section title is written.
-                        System.Collections.Generic.List<string[]> lines = this.a(tableNo, true);
+                        System.Collections.Generic.List<string[]> lines = this.GetSectionRows(tableNo, true);
                         int lineFirst = 0;
                         int lineLast = (lines.Count - 1);
                         for (int lineIndex = lineFirst; (lineIndex <= lineLast); lineIndex = (lineIndex + 1)) {

@@ -25,7 +25,7 @@ namespace EvviZo {
             // Yyyymm項目のバリチェック
             if (global::w.EtcFunction.a(txbYyyyMm.Text, ref msg)) {
                 txbYyyyMm.Text = Conversions.ToDate(txbYyyyMm.Text).ToString((string)global::g.kk.ydn());
-                K(false);
+                RefreshSheet(false);
             }
             else {
                 DialogDefault dialog = new DialogDefault(msg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
@@ -322,19 +322,19 @@ namespace EvviZo {
                 switch (dispSalesType) {
                     case DispSalesType.Both:
                         {
-                            rey(index);
+                            DrawSalesAndWosalesGraph(index);
                             break;
                         }
 
                     case DispSalesType.Sales:
                         {
-                            rez(index);
+                            DrawSalesGraph(index);
                             break;
                         }
 
                     case DispSalesType.WoSales:
                         {
-                            rfa(index);
+                            DrawWosalesGraph(index);
                             break;
                         }
                 }
@@ -343,19 +343,19 @@ namespace EvviZo {
                 switch (dispPayInsType) {
                     case DispPayInsType.Both:
                         {
-                            rfb(index);
+                            DrawPayAndInsGraph(index);
                             break;
                         }
 
                     case DispPayInsType.Payment:
                         {
-                            rfc(index);
+                            DrawPaymentGraph(index);
                             break;
                         }
 
                     case DispPayInsType.Ins:
                         {
-                            rfd(index);
+                            DrawInsGraph(index);
                             break;
                         }
                 }
@@ -381,16 +381,16 @@ namespace EvviZo {
         private void changeTab(int index) {
             switch (index) {
                 case 0:
-                    WD();
-                    xcl();
+                    SetDefaultDay();
+                    LoadDaySales();
                     break;
                 case 1:
-                    xcm();
-                    s(true);
+                    SetDefaultMonth();
+                    LoadMonthSales(true);
                     break;
                 case 2:
-                    xcn();
-                    xco();
+                    SetDefaultYearBeginMonth();
+                    LoadYearSales();
                     break;
             }
         }
@@ -421,7 +421,7 @@ namespace EvviZo {
                 }
             }
 
-            t(name, tbl);
+            ShowTableInGrid(name, tbl);
         }
 
         /// <summary>
@@ -441,7 +441,7 @@ namespace EvviZo {
                 adapter.Fill(tbl);
             }
 
-            t(name, tbl);
+            ShowTableInGrid(name, tbl);
         }
     }
 }

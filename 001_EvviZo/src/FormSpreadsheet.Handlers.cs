@@ -24,7 +24,7 @@ namespace EvviZo
 			JoinPageButton(btn_byyear, C1DockingTabPage3);
 			JoinPageButton(btn_unpaid, C1DockingTabPage9);
 			catab_daymonthyear.SelectedIndexChanging += tabMain_SelectedIndexChanging;
-			cbbx_attending.SelectedIndexChanged += rhd;
+			cbbx_attending.SelectedIndexChanged += SheetOption_Changed;
 			btn_print.Click += btn_print_Click;
 			btn_csv_export.Click += btn_csv_export_Click;
 			btn_output_file.Click += btn_output_file_Click;
@@ -35,12 +35,12 @@ namespace EvviZo
 			JoinSheetButton(btn_sales_byday_detail, () => ShowDayPanel(pnl_sales_byday_detail));
 			JoinSheetButton(btn_sales_byday_bycust, () => ShowDayPanel(pnl_cust_no_byday));
 			tbx_date_byday.Enter += prcDateItem_Enter;
-			tbx_date_byday.Leave += rgr;
+			tbx_date_byday.Leave += tbx_unpaid_daterange_Leave;
 			btn_date_byday.Click += (s, e) => displayDateButton(tbx_date_byday);
 			btn_date_byday_prevday.Click += (s, e) => SetDay(-1);
 			btn_date_byday_nextday.Click += (s, e) => SetDay(1);
 			btn_date_byday_today.Click += (s, e) => SetDay(0);
-			cbx_sales_byday_disp_old_sales.CheckedChanged += rhd;
+			cbx_sales_byday_disp_old_sales.CheckedChanged += SheetOption_Changed;
 			tbx_cust_no_byday.Enter += preText_Enter;
 			btn_sales_byday_chg_cust_no.Click += btn_sales_byday_chg_cust_no_Click;
 			btn_execlude_sales.Click += btn_execlude_sales_Click;
@@ -48,7 +48,7 @@ namespace EvviZo
 			// 月別
 			JoinSheetButton(btn_sales_bymonth_total, () => c1tab_bymonth.SelectedTab = c1tabpage_bymonth1);
 			JoinSheetButton(btn_sales_bymonth_bykind, () => c1tab_bymonth.SelectedTab = c1tabpage_bymonth2);
-			dbtn_sales_bymonth_bycategory.Click += (o, e) => { c1tab_bymonth.SelectedTab = c1tabpage_bymonth3; xcm(); s(true); };
+			dbtn_sales_bymonth_bycategory.Click += (o, e) => { c1tab_bymonth.SelectedTab = c1tabpage_bymonth3; SetDefaultMonth(); LoadMonthSales(true); };
 			tbx_date_bymonth.Enter += prcTxbYyyyMm_Enter;
 			btn_sales_bymonth_prevpage.Click += (o, e) => SetMonth(-1);
 			btn_sales_bymonth_nextpage.Click += (o, e) => SetMonth(1);
@@ -58,11 +58,11 @@ namespace EvviZo
 			JoinSheetButton(btn_sales_byyear_etc, () => ShowYearPanel(false));
 			foreach (CheckBox box in new[] { cbx_sales_byyear_bycust_reflect_discount, cbx_byyear_bykind_reflect_discount })
 			{
-				box.CheckedChanged += rhd;
+				box.CheckedChanged += SheetOption_Changed;
 			}
 			foreach (RadioButton order in new[] { rbtn_byyear_bycust_disporder_count, rbtn_byyear_bycust_disporder_amount, rbtn_byyear_bykind_disporder_count, rbtn_byyear_bykind_disporder_amount, rbtn_byyear_byconsult_disporder_consultno, rbtn_byyear_byconsult_disporder_amount })
 			{
-				order.CheckedChanged += (s, e) => { if (((RadioButton)s).Checked) K(false); };
+				order.CheckedChanged += (s, e) => { if (((RadioButton)s).Checked) RefreshSheet(false); };
 			}
 			JoinGraphOption(rbtn_graphtype_bar, () => graphType = GraphType.Bar);
 			JoinGraphOption(rbtn_graphtype_xyplot, () => graphType = GraphType.XYPlot);
@@ -79,15 +79,15 @@ namespace EvviZo
 			// 未収金・預り金
 			rbtn_unpaid_daterange.CheckedChanged += (s, e) => pnl_unpaid_daterange.Enabled = rbtn_unpaid_daterange.Checked;
 			rbtn_unpaid_all.CheckedChanged += (s, e) => pnl_unpaid_daterange.Enabled = rbtn_unpaid_daterange.Checked;
-			tbx_unpaid_daterange.Enter += rgq;
-			tbx_unpaid_daterange.Leave += rgr;
+			tbx_unpaid_daterange.Enter += tbx_unpaid_daterange_Enter;
+			tbx_unpaid_daterange.Leave += tbx_unpaid_daterange_Leave;
 			btn_unpaid_daterange.Click += (s, e) => displayDateButton(tbx_unpaid_daterange);
 			btn_unpaid_total.Click += (s, e) => ReadUnpaidDeposit(C1DockingTabPage10, c1fg_unpaid, rbtn_unpaid_daterange, tbx_unpaid_daterange);
-			btn_unpaid_registDB.Click += rgm;
+			btn_unpaid_registDB.Click += btn_unpaid_registDB_Click;
 			rbtn_deposit_daterange.CheckedChanged += (s, e) => pnl_deposit_daterange.Enabled = rbtn_deposit_daterange.Checked;
 			rbtn_deposit_all.CheckedChanged += (s, e) => pnl_deposit_daterange.Enabled = rbtn_deposit_daterange.Checked;
-			tbx_deposit_daterange.Enter += rgx;
-			tbx_deposit_daterange.Leave += rgy;
+			tbx_deposit_daterange.Enter += tbx_deposit_daterange_Enter;
+			tbx_deposit_daterange.Leave += tbx_deposit_daterange_Leave;
 			btn_deposit_daterange.Click += (s, e) => displayDateButton(tbx_deposit_daterange);
 			btn_deposit_total.Click += (s, e) => ReadUnpaidDeposit(C1DockingTabPage11, c1fg_deposit, rbtn_deposit_daterange, tbx_deposit_daterange);
 		}
@@ -137,25 +137,25 @@ namespace EvviZo
 		{
 			DateTime day = days != 0 && Information.IsDate(tbx_date_byday.Text) ? Conversions.ToDate(tbx_date_byday.Text).AddDays(days) : DateAndTime.Today;
 			tbx_date_byday.Text = day.ToString("yyyy/MM/dd");
-			K(false);
+			RefreshSheet(false);
 		}
 
 		// 前月・翌月: the month shown moves and its sheet is read.
 		private void SetMonth(int months)
 		{
-			xcm();
+			SetDefaultMonth();
 			tbx_date_bymonth.Text = Conversions.ToDate(tbx_date_bymonth.Text + "/01").AddMonths(months).ToString("yyyy/MM");
-			K(false);
+			RefreshSheet(false);
 		}
 
-		// prcTxbYyyyMm_TextChanged, rhd: the sheet of the page shown is read again.
-		private void K(bool p0)
+		// prcTxbYyyyMm_TextChanged, SheetOption_Changed: the sheet of the page shown is read again.
+		private void RefreshSheet(bool p0)
 		{
 			changeTab(catab_daymonthyear.SelectedIndex);
 		}
 
 		// changeTab, 日別: the day shown (today when none), then its sales.
-		private void WD()
+		private void SetDefaultDay()
 		{
 			if (!Information.IsDate(tbx_date_byday.Text))
 			{
@@ -163,13 +163,13 @@ namespace EvviZo
 			}
 		}
 
-		private void xcl()
+		private void LoadDaySales()
 		{
 			loadSalesTable(c1fg_sales_byday.Name, tbx_date_byday.Text, tbx_date_byday.Text);
 		}
 
 		// changeTab, 月別: the month shown (this month when none), then its sales.
-		private void xcm()
+		private void SetDefaultMonth()
 		{
 			if (!Information.IsDate(tbx_date_bymonth.Text + "/01"))
 			{
@@ -177,7 +177,7 @@ namespace EvviZo
 			}
 		}
 
-		private void s(bool p0)
+		private void LoadMonthSales(bool p0)
 		{
 			DateTime first = Conversions.ToDate(tbx_date_bymonth.Text + "/01");
 			loadSalesTable(c1fg_sales_bymonth_total.Name, first.ToString("yyyy/MM/dd"), first.AddMonths(1).AddDays(-1).ToString("yyyy/MM/dd"));
@@ -185,7 +185,7 @@ namespace EvviZo
 
 		// changeTab, 年別: the twelve months from the first month shown (this month a year back when none), then
 		// their sales.
-		private void xcn()
+		private void SetDefaultYearBeginMonth()
 		{
 			if (!Information.IsDate(tbx_date_byyear_beginmonth.Text + "/01"))
 			{
@@ -193,7 +193,7 @@ namespace EvviZo
 			}
 		}
 
-		private void xco()
+		private void LoadYearSales()
 		{
 			DateTime first = Conversions.ToDate(tbx_date_byyear_beginmonth.Text + "/01");
 			lbl_date_byyear_endmonth.Text = first.AddMonths(11).ToString("yyyy/MM");
@@ -202,40 +202,40 @@ namespace EvviZo
 
 		// setupByDispType: the graph of one kind is drawn from the year's sales, which are
 		// read first (changeTab 2).
-		private void rey(int index)
+		private void DrawSalesAndWosalesGraph(int index)
 		{
 			changeTab(2);
 		}
 
-		private void rez(int index)
+		private void DrawSalesGraph(int index)
 		{
 			changeTab(2);
 		}
 
-		private void rfa(int index)
+		private void DrawWosalesGraph(int index)
 		{
 			changeTab(2);
 		}
 
-		private void rfb(int index)
+		private void DrawPayAndInsGraph(int index)
 		{
 			changeTab(2);
 		}
 
-		private void rfc(int index)
+		private void DrawPaymentGraph(int index)
 		{
 			changeTab(2);
 		}
 
-		private void rfd(int index)
+		private void DrawInsGraph(int index)
 		{
 			changeTab(2);
 		}
 
 		// FormSpreadsheetAccessors.SetCalendar: when a day is picked in the calendar the sheet is read again.
-		private void O(object sender, FormClosingEventArgs e)
+		private void frm_calendar_FormClosing(object sender, FormClosingEventArgs e)
 		{
-			K(false);
+			RefreshSheet(false);
 		}
 
 		// 未収金・預り金の集計: the sales of the range (all when not limited) on the page's sheet.
@@ -251,13 +251,13 @@ namespace EvviZo
 			switch (catab_daymonthyear.SelectedIndex)
 			{
 				case 1:
-					xcm();
+					SetDefaultMonth();
 					DateTime month = Conversions.ToDate(tbx_date_bymonth.Text + "/01");
 					begin = month.ToString("yyyy/MM/dd");
 					end = month.AddMonths(1).AddDays(-1).ToString("yyyy/MM/dd");
 					break;
 				case 2:
-					xcn();
+					SetDefaultYearBeginMonth();
 					DateTime first = Conversions.ToDate(tbx_date_byyear_beginmonth.Text + "/01");
 					begin = first.ToString("yyyy/MM/dd");
 					end = first.AddMonths(12).AddDays(-1).ToString("yyyy/MM/dd");
@@ -267,7 +267,7 @@ namespace EvviZo
 					end = c1tab_unpaid_deposit.SelectedIndex == 0 ? tbx_unpaid_daterange.Text : tbx_deposit_daterange.Text;
 					break;
 				default:
-					WD();
+					SetDefaultDay();
 					begin = tbx_date_byday.Text;
 					end = tbx_date_byday.Text;
 					break;
@@ -288,24 +288,24 @@ namespace EvviZo
 			switch (mode)
 			{
 				case 0:
-					PrintReport_w(frm_prtsetting);
+					PrintDaySales(frm_prtsetting);
 					break;
 				case 1:
-					if (c1tab_bymonth.SelectedIndex == 1) x(frm_prtsetting);
-					else if (c1tab_bymonth.SelectedIndex == 2) c(frm_prtsetting);
-					else rde(frm_prtsetting);
+					if (c1tab_bymonth.SelectedIndex == 1) PrintMonthByKind(frm_prtsetting);
+					else if (c1tab_bymonth.SelectedIndex == 2) PrintMonthByCategory(frm_prtsetting);
+					else PrintMonthTotal(frm_prtsetting);
 					break;
 				case 2:
-					if (!c1tab_byyear_etc.Visible) PrintReport_g(frm_prtsetting);
-					else if (c1tab_byyear_etc.SelectedIndex == 1) b(frm_prtsetting);
-					else if (c1tab_byyear_etc.SelectedIndex == 2) a(frm_prtsetting, 2);
-					else F(frm_prtsetting);
+					if (!c1tab_byyear_etc.Visible) PrintYearTotal(frm_prtsetting);
+					else if (c1tab_byyear_etc.SelectedIndex == 1) PrintYearByKind(frm_prtsetting);
+					else if (c1tab_byyear_etc.SelectedIndex == 2) PrintYearByConsult(frm_prtsetting, 2);
+					else PrintYearByCustomer(frm_prtsetting);
 					break;
 				case 3:
-					H(frm_prtsetting);
+					PrintUnpaid(frm_prtsetting);
 					break;
 				default:
-					r(frm_prtsetting);
+					PrintDeposit(frm_prtsetting);
 					break;
 			}
 		}
@@ -331,7 +331,7 @@ namespace EvviZo
 				begin = dialog.tbx_begindate.Text;
 				end = dialog.tbx_enddate.Text;
 			}
-			b(path, begin, end);
+			ExportSalesRange(path, begin, end);
 		}
 
 		// ファイル出力 (締め): the closing check first; after it the day's sales go to the file chosen, or the
@@ -353,7 +353,7 @@ namespace EvviZo
 			string path = ChooseFile(DateAndTime.Today.ToString("yyyyMMdd"), rbtn_fileoutput_xls.Checked ? ".xls" : ".csv");
 			if (path != null)
 			{
-				b(path, DateAndTime.Today.ToString("yyyy/MM/dd"), DateAndTime.Today.ToString("yyyy/MM/dd"));
+				ExportSalesRange(path, DateAndTime.Today.ToString("yyyy/MM/dd"), DateAndTime.Today.ToString("yyyy/MM/dd"));
 			}
 		}
 
@@ -383,7 +383,7 @@ namespace EvviZo
 			filterInsPf = dialog.m_filter_ins_pf;
 			isDispExclude = dialog.m_is_disp_exclude;
 			lbl_exclude_msg.Visible = isDispExclude;
-			K(false);
+			RefreshSheet(false);
 		}
 
 		// 飼主番号: the day's sales of one customer.
@@ -394,7 +394,7 @@ namespace EvviZo
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
 				tbx_cust_no_byday.Text = dialog.m_cust_no;
-				K(false);
+				RefreshSheet(false);
 			}
 		}
 

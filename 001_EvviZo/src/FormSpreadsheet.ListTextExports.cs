@@ -53,7 +53,7 @@ namespace EvviZo
             return values;
         }
 
-        private void a(string filePath, List<string[]> rows)
+        private void ExportListToText(string filePath, List<string[]> rows)
         {
             var text = new StringBuilder();
 
@@ -98,7 +98,7 @@ namespace EvviZo
             }
         }
 
-        private void x(string filePath, bool asList)
+        private void ExportSummaryToText(string filePath, bool asList)
         {
             if (rbx.Rows.Count == 0)
             {
@@ -196,7 +196,7 @@ namespace EvviZo
 
                                 if (!asList)
                                 {
-                                    DataTable sectionTable = this.x(sectionNumber);
+                                    DataTable sectionTable = this.GetSectionTable(sectionNumber);
                                     writer.Write((string)global::g.kk.ypq());
                                     writer.Write(sectionTitle);
                                     writer.Write((string)global::g.kk.ypq());
@@ -273,7 +273,7 @@ namespace EvviZo
                                     writer.Write((string)global::g.kk.ypq());
                                     writer.Write(sectionTitle + (string)global::g.kk.ypq());
 
-                                    List<string[]> sectionRows = this.a(sectionNumber, false);
+                                    List<string[]> sectionRows = this.GetSectionRows(sectionNumber, false);
 
                                     foreach (string[] fields in sectionRows)
                                     {
@@ -324,7 +324,7 @@ namespace EvviZo
             }
         }
 
-        private void wB(string filePath)
+        private void ExportDistinctSales(string filePath)
         {
             DataTable distinctTable = rbd.Clone();
             List<int> seenIds = new List<int>();
@@ -343,7 +343,7 @@ namespace EvviZo
             E(filePath, distinctTable);
         }
 
-        private void b(string filePath, string rangeStart, string rangeEnd)
+        private void ExportSalesRange(string filePath, string rangeStart, string rangeEnd)
         {
             try
             {

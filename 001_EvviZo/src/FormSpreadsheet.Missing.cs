@@ -19,9 +19,9 @@ namespace EvviZo
 		}
 
 		// FormSpreadsheetAccessors.SetDropDownItems: the item drop-down's FormClosed
-		private void a(object sender, FormClosedEventArgs e)
+		private void frm_item_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			throw new NotSupportedException("FormSpreadsheet.a");
+			throw new NotSupportedException("FormSpreadsheet.frm_item_FormClosed");
 		}
 
 		// prepareTables
@@ -43,24 +43,24 @@ namespace EvviZo
 		}
 
 		// showDistinctRows, loadSalesTable
-		private void t(string name, DataTable table)
+		private void ShowTableInGrid(string name, DataTable table)
 		{
-			throw new NotSupportedException("FormSpreadsheet.t");
+			throw new NotSupportedException("FormSpreadsheet.ShowTableInGrid");
 		}
 
-		// ExportSummaryToExcel, x (the table of one section)
-		private DataTable x(int sectionNumber)
+		// ExportSummaryToExcel, ExportSummaryToText (the table of one section)
+		private DataTable GetSectionTable(int sectionNumber)
 		{
-			throw new NotSupportedException("FormSpreadsheet.x");
+			throw new NotSupportedException("FormSpreadsheet.GetSectionTable");
 		}
 
-		// ExportSummaryToExcel, x (the rows of one section)
-		private List<string[]> a(int sectionNumber, bool p1)
+		// ExportSummaryToExcel, ExportSummaryToText (the rows of one section)
+		private List<string[]> GetSectionRows(int sectionNumber, bool p1)
 		{
-			throw new NotSupportedException("FormSpreadsheet.a");
+			throw new NotSupportedException("FormSpreadsheet.GetSectionRows");
 		}
 
-		// wB, b (writes a table to a file)
+		// ExportDistinctSales, ExportSalesRange (writes a table to a file)
 		private void E(string filePath, DataTable table)
 		{
 			throw new NotSupportedException("FormSpreadsheet.E");
@@ -84,52 +84,52 @@ namespace EvviZo
 			throw new NotSupportedException("FormSpreadsheet.M");
 		}
 
-		// PrintReport_w; the piece names it w, which the namespace w hides
-		private C1.C1Report.C1Report BuildReport_w(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintDaySales
+		private C1.C1Report.C1Report BuildDaySalesReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.BuildReport_w");
+			throw new NotSupportedException("FormSpreadsheet.BuildDaySalesReport");
 		}
 
-		// rde
-		private C1.C1Report.C1Report rde(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintMonthTotal
+		private C1.C1Report.C1Report BuildMonthTotalReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.rde");
+			throw new NotSupportedException("FormSpreadsheet.BuildMonthTotalReport");
 		}
 
-		// x
-		private C1.C1Report.C1Report x(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintMonthByKind
+		private C1.C1Report.C1Report BuildMonthByKindReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.x");
+			throw new NotSupportedException("FormSpreadsheet.BuildMonthByKindReport");
 		}
 
-		// c
-		private C1.C1Report.C1Report c(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintMonthByCategory
+		private C1.C1Report.C1Report BuildMonthByCategoryReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.c");
+			throw new NotSupportedException("FormSpreadsheet.BuildMonthByCategoryReport");
 		}
 
-		// PrintReport_g; the piece names it g, which the namespace g hides
-		private C1.C1Report.C1Report BuildReport_g(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintYearTotal
+		private C1.C1Report.C1Report BuildYearTotalReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.BuildReport_g");
+			throw new NotSupportedException("FormSpreadsheet.BuildYearTotalReport");
 		}
 
-		// F
-		private C1.C1Report.C1Report F(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintYearByCustomer
+		private C1.C1Report.C1Report BuildYearByCustomerReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.F");
+			throw new NotSupportedException("FormSpreadsheet.BuildYearByCustomerReport");
 		}
 
-		// b
-		private C1.C1Report.C1Report b(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintYearByKind
+		private C1.C1Report.C1Report BuildYearByKindReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.b");
+			throw new NotSupportedException("FormSpreadsheet.BuildYearByKindReport");
 		}
 
-		// a
-		private C1.C1Report.C1Report a(string filename, DialogPrintSettingSpreadSheet setting, int printType)
+		// PrintYearByConsult
+		private C1.C1Report.C1Report BuildYearByConsultReport(string filename, DialogPrintSettingSpreadSheet setting, int printType)
 		{
-			throw new NotSupportedException("FormSpreadsheet.a");
+			throw new NotSupportedException("FormSpreadsheet.BuildYearByConsultReport");
 		}
 
 		// rgk
@@ -162,28 +162,28 @@ namespace EvviZo
 			throw new NotSupportedException("FormSpreadsheet.BuildReport_e");
 		}
 
-		// H
-		private C1.C1Report.C1Report v(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintUnpaid
+		private C1.C1Report.C1Report BuildUnpaidReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.v");
+			throw new NotSupportedException("FormSpreadsheet.BuildUnpaidReport");
 		}
 
-		// r
-		private C1.C1Report.C1Report G(string filename, DialogPrintSettingSpreadSheet setting)
+		// PrintDeposit
+		private C1.C1Report.C1Report BuildDepositReport(string filename, DialogPrintSettingSpreadSheet setting)
 		{
-			throw new NotSupportedException("FormSpreadsheet.G");
+			throw new NotSupportedException("FormSpreadsheet.BuildDepositReport");
 		}
 
-		// rgk, W ... (prints the report with the setting and margins)
-		private bool a(DialogPrintSettingSpreadSheet setting, C1.C1Report.C1Report report, double top, double bottom)
+		// PrintDaySales, rgk, W ... (prints the report with the setting and margins)
+		private bool PrintReport(DialogPrintSettingSpreadSheet setting, C1.C1Report.C1Report report, double top, double bottom)
 		{
-			throw new NotSupportedException("FormSpreadsheet.a");
+			throw new NotSupportedException("FormSpreadsheet.PrintReport");
 		}
 
-		// rgm
-		private void xcp()
+		// btn_unpaid_registDB_Click
+		private void RegisterUnpaid()
 		{
-			throw new NotSupportedException("FormSpreadsheet.xcp");
+			throw new NotSupportedException("FormSpreadsheet.RegisterUnpaid");
 		}
 	}
 }

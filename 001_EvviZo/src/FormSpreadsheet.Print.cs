@@ -144,7 +144,7 @@ namespace EvviZo
             }
         }
 
-        private void PrintReport_w(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintDaySales(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -154,18 +154,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = BuildReport_w(filename, PRT_sett);
+            var c1r = BuildDaySalesReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aeqq());
         }
 
-        private void rde(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintMonthTotal(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -175,18 +175,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = rde(filename, PRT_sett);
+            var c1r = BuildMonthTotalReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aeqq());
         }
 
-        private void x(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintMonthByKind(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -196,18 +196,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = x(filename, PRT_sett);
+            var c1r = BuildMonthByKindReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aeqq());
         }
 
-        private void c(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintMonthByCategory(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -217,18 +217,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = c(filename, PRT_sett);
+            var c1r = BuildMonthByCategoryReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aeqd());
         }
 
-        private void PrintReport_g(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintYearTotal(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -238,18 +238,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = BuildReport_g(filename, PRT_sett);
+            var c1r = BuildYearTotalReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aeqd());
         }
 
-        private void F(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintYearByCustomer(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -259,18 +259,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = F(filename, PRT_sett);
+            var c1r = BuildYearByCustomerReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aepw());
         }
 
-        private void b(DialogPrintSettingSpreadSheet PRT_sett)
+        private void PrintYearByKind(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -280,20 +280,20 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = b(filename, PRT_sett);
+            var c1r = BuildYearByKindReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
             {
                 global::w.EtcFunction.ShowNotice(kk.aepw());
             }
         }
 
-        private void a(DialogPrintSettingSpreadSheet PRT_sett, int Ptype)
+        private void PrintYearByConsult(DialogPrintSettingSpreadSheet PRT_sett, int Ptype)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -303,14 +303,14 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = a(filename, PRT_sett, Ptype);
+            var c1r = BuildYearByConsultReport(filename, PRT_sett, Ptype);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aepb());
         }
 
@@ -334,7 +334,7 @@ namespace EvviZo
             var successflag = true;
             foreach (var c1r in c1rs)
             {
-                if (!a(PRT_sett, c1r, 7.8d, 7.8d))
+                if (!PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 {
                     successflag = false;
                     break;
@@ -365,7 +365,7 @@ namespace EvviZo
             var successflag = true;
             foreach (var c1r in c1rs)
             {
-                if (!a(PRT_sett, c1r, 9.9d, 10.9d))
+                if (!PrintReport(PRT_sett, c1r, 9.9d, 10.9d))
                 {
                     successflag = false;
                     break;
@@ -393,7 +393,7 @@ namespace EvviZo
                 return;
             }
 
-            if (a(PRT_sett, c1r, 9.9d, 10.9d))
+            if (PrintReport(PRT_sett, c1r, 9.9d, 10.9d))
                 global::w.EtcFunction.ShowNotice(kk.aeoh());
         }
 
@@ -414,7 +414,7 @@ namespace EvviZo
                 return;
             }
 
-            if (a(PRT_sett, c1r, 9.9d, 10.9d))
+            if (PrintReport(PRT_sett, c1r, 9.9d, 10.9d))
                 global::w.EtcFunction.ShowNotice(kk.ype() + outputTitle + kk.aeoe());
         }
 
@@ -435,11 +435,11 @@ namespace EvviZo
                 return;
             }
 
-            if (a(PRT_sett, c1r, 7.8d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 7.8d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aent());
         }
 
-        internal void H(DialogPrintSettingSpreadSheet PRT_sett)
+        internal void PrintUnpaid(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -449,20 +449,20 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = v(filename, PRT_sett);
+            var c1r = BuildUnpaidReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 5d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 5d, 7.8d))
             {
                 global::w.EtcFunction.ShowNotice(kk.aeml());
             }
         }
 
-        internal void r(DialogPrintSettingSpreadSheet PRT_sett)
+        internal void PrintDeposit(DialogPrintSettingSpreadSheet PRT_sett)
         {
             var filename = Path.GetFullPath(ac.PATH_RESOURCE_DIR + kk.aemb());
             if (!File.Exists(filename))
@@ -472,18 +472,18 @@ namespace EvviZo
                 return;
             }
 
-            var c1r = G(filename, PRT_sett);
+            var c1r = BuildDepositReport(filename, PRT_sett);
             if (c1r is null)
             {
                 Cursor = Cursors.Default;
                 return;
             }
 
-            if (a(PRT_sett, c1r, 5d, 7.8d))
+            if (PrintReport(PRT_sett, c1r, 5d, 7.8d))
                 global::w.EtcFunction.ShowNotice(kk.aemf());
         }
 
-        private void rgm(object sender, EventArgs e)
+        private void btn_unpaid_registDB_Click(object sender, EventArgs e)
         {
             if (!global::w.EtcFunction.CheckLicense(true))
             {
@@ -494,18 +494,18 @@ namespace EvviZo
             var result = MessageBox.Show(msg, (string)kk.aelk(), MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk);
             if (result == DialogResult.Yes)
             {
-                xcp();
+                RegisterUnpaid();
                 global::w.EtcFunction.ShowNotice(kk.aell());
             }
         }
 
-        private void rgq(object sender, EventArgs e)
+        private void tbx_unpaid_daterange_Enter(object sender, EventArgs e)
         {
             var obj = (TextBox)sender;
             textBeforeEdit = obj.Text;
         }
 
-        private void rgr(object sender, EventArgs e)
+        private void tbx_unpaid_daterange_Leave(object sender, EventArgs e)
         {
             var obj = (TextBox)sender;
             string err = "";
@@ -543,7 +543,7 @@ namespace EvviZo
             }
         }
 
-        private void a(Graphics g, Rectangle rectangle)
+        private void DrawCheckMark(Graphics g, Rectangle rectangle)
         {
             var pen = new Pen(Color.FromArgb(64, 64, 96), 2f);
             try
@@ -560,12 +560,12 @@ namespace EvviZo
             }
         }
 
-        private void rgx(object sender, EventArgs e)
+        private void tbx_deposit_daterange_Enter(object sender, EventArgs e)
         {
             textBeforeEdit = ((TextBox)sender).Text;
         }
 
-        private void rgy(object sender, EventArgs e)
+        private void tbx_deposit_daterange_Leave(object sender, EventArgs e)
         {
             var obj = (TextBox)sender;
             string err = "";
@@ -608,16 +608,16 @@ namespace EvviZo
             }
         }
 
-        private void a(object sender, ReportEventArgs e)
+        private void OnReportError(object sender, ReportEventArgs e)
         {
             var strは = kk.aein() + e.Exception.Message + Enum.GetName(typeof(SectionTypeEnum), e.Section) + kk.xtr() + e.Text + kk.ypq();
             AppendErrorLog(strは);
             FlushErrorLog();
         }
 
-        private void rhd(object sender, EventArgs e)
+        private void SheetOption_Changed(object sender, EventArgs e)
         {
-            K(false);
+            RefreshSheet(false);
         }
     }
 }

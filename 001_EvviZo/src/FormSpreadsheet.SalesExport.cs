@@ -368,7 +368,7 @@ namespace EvviZo
 
         /// <summary>
         /// Writes the rbx table the same way as ossinitb1table, and then adds one block per
-        /// category name in sectionTitles with the item lists that a() returns.
+        /// category name in sectionTitles with the item lists that GetSectionRows() returns.
         /// </summary>
         private void ossinitb1bydate(string pgss)
         {
@@ -457,11 +457,11 @@ namespace EvviZo
                     for (int ndx_arrcat = 0; ndx_arrcat <= loopTo; ndx_arrcat++)
                     {
                         strftebl.Write(Resources.SPREADSHEET_0040);
-                        // Categories passed to a() are numbered from 1, so sectionTitles[0] goes with
+                        // Categories passed to GetSectionRows() are numbered from 1, so sectionTitles[0] goes with
                         // category 1.
                         ndx_fee_cate = ndx_arrcat + 1;
                         strftebl.Write(sectionTitles[ndx_arrcat] + Resources.SPREADSHEET_0040);
-                        List<string[]> tarAry = a(ndx_fee_cate, false);
+                        List<string[]> tarAry = GetSectionRows(ndx_fee_cate, false);
                         foreach (string[] tarTmpAry in tarAry)
                         {
                             for (int ndx_arritem = 0; ndx_arritem < tarTmpAry.Length; ndx_arritem++)
