@@ -30,12 +30,12 @@ namespace EvviZo
                 DataRow[] petRows = null;
 
                 // メモリ上検索 Customer情報
-                _callingHistory = new DataTable();
+                _customerTable = new DataTable();
                 string query = "SELECT * FROM " + global::w.ac.TBL_CUSTDATA + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ";
                 System.Data.SqlClient.SqlDataAdapter customerAdapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.ConnectionString1);
                 try
                 {
-                    customerAdapter.Fill(_callingHistory);
+                    customerAdapter.Fill(_customerTable);
                 }
                 finally
                 {
@@ -46,7 +46,7 @@ namespace EvviZo
                 }
                 log += (string)global::g.kk.adgv();
                 // バーコードは10桁か？
-                DataRow[] customerRows = _callingHistory.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
+                DataRow[] customerRows = _customerTable.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
                 if (customerRows.Length > 0)
                 {
                     log += ":顧客検索:バーコードは10桁" + Constants.vbCrLf;
@@ -90,7 +90,7 @@ namespace EvviZo
                         string part = barcode;
                         while (part.Length >= 6)
                         {
-                            customerRows = _callingHistory.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
+                            customerRows = _customerTable.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
                             if (customerRows.Length > 0)
                             {
                                 string sub1 = Information.IsDBNull(customerRows[0]["I_SUB1_BAR"]) ? "" : Conversions.ToString(customerRows[0]["I_SUB1_BAR"]);
@@ -286,11 +286,11 @@ namespace EvviZo
                 log += ":顧客検索" + Constants.vbCrLf;
 
                 // メモリ上検索
-                _callingHistory2 = new DataTable();
+                _friendTable = new DataTable();
                 System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_FRIEND + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ", global::w.ac.ConnectionString1);
                 try
                 {
-                    adapter.Fill(_callingHistory2);
+                    adapter.Fill(_friendTable);
                 }
                 finally
                 {
@@ -301,7 +301,7 @@ namespace EvviZo
                 }
                 log += (string)global::g.kk.adgv();
                 // バーコードは10桁か？
-                DataRow[] rows = _callingHistory2.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
+                DataRow[] rows = _friendTable.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
                 if (rows.Length > 0)
                 {
                     log += ":顧客検索:バーコードは10桁" + Constants.vbCrLf;
@@ -339,7 +339,7 @@ namespace EvviZo
                         while (part.Length >= 6)
                         {
                             log += ":メモリ上検索で顧客検索:顧客本人or友達:for " + Constants.vbCrLf;
-                            rows = _callingHistory2.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
+                            rows = _friendTable.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
                             if (rows.Length > 0)
                             {
                                 // 登録ＣＤ

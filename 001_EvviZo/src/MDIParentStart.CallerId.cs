@@ -562,9 +562,9 @@ namespace EvviZo
 				ProjectData.SetProjectError(ex);
 				SocketException e = ex;
 				string sMes = "";
-				// The _udpPort error code gets its own message naming the port; any other socket error
+				// The _portInUseError code gets its own message naming the port; any other socket error
 				// shows its code and text.
-				if (e.ErrorCode == _udpPort)
+				if (e.ErrorCode == _portInUseError)
 				{
 					sMes = global::g.kk.adjm();
 					sMes = sMes + global::g.kk.adjn() + sPort;

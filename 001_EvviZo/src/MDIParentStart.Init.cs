@@ -22,7 +22,7 @@ namespace EvviZo
 			Shown += MDIParentStart_Shown;
 			FormClosing += MDIParentStart_FormClosing;
 			KeyDown += MDIParentStart_KeyDown;
-			_udpPort = 10048;
+			_portInUseError = 10048;
 			_terminateDate = "";
 			_statusText = "";
 			_version = "";

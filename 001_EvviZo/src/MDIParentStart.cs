@@ -287,21 +287,21 @@ namespace EvviZo
 
 		private bool _isUdpListening;
 
-		private readonly int _udpPort;
+		private readonly int _portInUseError;
 
 		private UdpClient _udpClient;
 
-		private DataTable _callingHistory;
+		private DataTable _customerTable;
 
-		private DataTable _callingHistory2;
+		private DataTable _friendTable;
 
 		private DialogCallingHistory _callingHistoryDialog;
 
 		private Timer _clockTimer;
 
-		internal static string NdConfigName = (string)global::g.kk.adzn();
+		internal static string InsurancePlanTypeFixDate = (string)global::g.kk.adzn();
 
-		internal static string NdConfigName2 = (string)global::g.kk.adzo();
+		internal static string SetuyakuUpdateDate = (string)global::g.kk.adzo();
 
 		/// <summary>
 		/// Generated event wiring: the setter unhooks Tick from the old timer before hooking the
