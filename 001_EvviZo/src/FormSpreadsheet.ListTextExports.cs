@@ -53,11 +53,11 @@ namespace EvviZo
             return values;
         }
 
-        private void a(string filePath, List<string[]> rows)
+        private void ExportListToText(string filePath, List<string[]> rows)
         {
             var text = new StringBuilder();
 
-            text.Append(rcc + (string)global::g.kk.ypq());
+            text.Append(outputTitle + (string)global::g.kk.ypq());
 
             foreach (string[] fields in rows)
             {
@@ -98,7 +98,7 @@ namespace EvviZo
             }
         }
 
-        private void x(string filePath, bool asList)
+        private void ExportSummaryToText(string filePath, bool asList)
         {
             if (rbx.Rows.Count == 0)
             {
@@ -176,7 +176,7 @@ namespace EvviZo
                                         (string)global::g.kk.ypq(), ex.StackTrace, (string)global::g.kk.ypq()
                                     };
                                     string message = string.Concat(parts);
-                                    wi(message);
+                                    AppendErrorLog(message);
 
                                     ProjectData.ClearProjectError();
                                 }
@@ -187,16 +187,16 @@ namespace EvviZo
                             writer.Write((string)global::g.kk.ypq());
                             writer.Write((string)global::g.kk.aedx());
 
-                            int lastSection = rby.Length - 1;
+                            int lastSection = sectionTitles.Length - 1;
 
                             for (int sectionIndex = 0; sectionIndex <= lastSection; sectionIndex++)
                             {
                                 int sectionNumber = sectionIndex + 1;
-                                string sectionTitle = rby[sectionIndex];
+                                string sectionTitle = sectionTitles[sectionIndex];
 
                                 if (!asList)
                                 {
-                                    DataTable sectionTable = this.x(sectionNumber);
+                                    DataTable sectionTable = this.GetSectionTable(sectionNumber);
                                     writer.Write((string)global::g.kk.ypq());
                                     writer.Write(sectionTitle);
                                     writer.Write((string)global::g.kk.ypq());
@@ -260,7 +260,7 @@ namespace EvviZo
                                                 (string)global::g.kk.ypq(), ex.StackTrace, (string)global::g.kk.ypq()
                                             };
                                             string message = string.Concat(parts);
-                                            wi(message);
+                                            AppendErrorLog(message);
 
                                             ProjectData.ClearProjectError();
                                         }
@@ -273,7 +273,7 @@ namespace EvviZo
                                     writer.Write((string)global::g.kk.ypq());
                                     writer.Write(sectionTitle + (string)global::g.kk.ypq());
 
-                                    List<string[]> sectionRows = this.a(sectionNumber, false);
+                                    List<string[]> sectionRows = this.GetSectionRows(sectionNumber, false);
 
                                     foreach (string[] fields in sectionRows)
                                     {
@@ -309,7 +309,7 @@ namespace EvviZo
                             (string)global::g.kk.aeib(), ex.Message, (string)global::g.kk.ypq(), ex.StackTrace, (string)global::g.kk.ypq()
                         };
                         string message = string.Concat(parts);
-                        wi(message);
+                        AppendErrorLog(message);
 
                         MessageBox.Show(ex.Message, (string)global::g.kk.aeic(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                         ProjectData.ClearProjectError();
@@ -320,11 +320,11 @@ namespace EvviZo
                     Cursor = Cursors.Default;
                 }
 
-                xcv();
+                FlushErrorLog();
             }
         }
 
-        private void wB(string filePath)
+        private void ExportDistinctSales(string filePath)
         {
             DataTable distinctTable = rbd.Clone();
             List<int> seenIds = new List<int>();
@@ -343,7 +343,7 @@ namespace EvviZo
             E(filePath, distinctTable);
         }
 
-        private void b(string filePath, string rangeStart, string rangeEnd)
+        private void ExportSalesRange(string filePath, string rangeStart, string rangeEnd)
         {
             try
             {

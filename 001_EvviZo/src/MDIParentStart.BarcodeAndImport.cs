@@ -30,12 +30,12 @@ namespace EvviZo
                 DataRow[] petRows = null;
 
                 // メモリ上検索 Customer情報
-                rli = new DataTable();
+                _customerTable = new DataTable();
                 string query = "SELECT * FROM " + global::w.ac.TBL_CUSTDATA + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ";
                 System.Data.SqlClient.SqlDataAdapter customerAdapter = new System.Data.SqlClient.SqlDataAdapter(query, global::w.ac.ConnectionString1);
                 try
                 {
-                    customerAdapter.Fill(rli);
+                    customerAdapter.Fill(_customerTable);
                 }
                 finally
                 {
@@ -46,7 +46,7 @@ namespace EvviZo
                 }
                 log += (string)global::g.kk.adgv();
                 // バーコードは10桁か？
-                DataRow[] customerRows = rli.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
+                DataRow[] customerRows = _customerTable.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
                 if (customerRows.Length > 0)
                 {
                     log += ":顧客検索:バーコードは10桁" + Constants.vbCrLf;
@@ -90,7 +90,7 @@ namespace EvviZo
                         string part = barcode;
                         while (part.Length >= 6)
                         {
-                            customerRows = rli.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
+                            customerRows = _customerTable.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
                             if (customerRows.Length > 0)
                             {
                                 string sub1 = Information.IsDBNull(customerRows[0]["I_SUB1_BAR"]) ? "" : Conversions.ToString(customerRows[0]["I_SUB1_BAR"]);
@@ -286,11 +286,11 @@ namespace EvviZo
                 log += ":顧客検索" + Constants.vbCrLf;
 
                 // メモリ上検索
-                rlj = new DataTable();
+                _friendTable = new DataTable();
                 System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter("SELECT * FROM " + global::w.ac.TBL_FRIEND + " " + Constants.vbCrLf + "WHERE (I_DEL_FLG = '0') " + Constants.vbCrLf + "ORDER BY I_RANK DESC, I_TEL_TIME DESC ", global::w.ac.ConnectionString1);
                 try
                 {
-                    adapter.Fill(rlj);
+                    adapter.Fill(_friendTable);
                 }
                 finally
                 {
@@ -301,7 +301,7 @@ namespace EvviZo
                 }
                 log += (string)global::g.kk.adgv();
                 // バーコードは10桁か？
-                DataRow[] rows = rlj.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
+                DataRow[] rows = _friendTable.Select(string.Format("I_BAR = '{0}'", barcode.Replace("'", "''")));
                 if (rows.Length > 0)
                 {
                     log += ":顧客検索:バーコードは10桁" + Constants.vbCrLf;
@@ -339,7 +339,7 @@ namespace EvviZo
                         while (part.Length >= 6)
                         {
                             log += ":メモリ上検索で顧客検索:顧客本人or友達:for " + Constants.vbCrLf;
-                            rows = rlj.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
+                            rows = _friendTable.Select(string.Format("I_BAR = '{0}'", part.Replace("'", "''")));
                             if (rows.Length > 0)
                             {
                                 // 登録ＣＤ
@@ -423,7 +423,7 @@ namespace EvviZo
         #region "設定値チェック"
         private void ExecuteSettingSql()
         {
-            string sql = xdp();
+            string sql = BuildCallHistoryInsertSql();
             if (Operators.CompareString(sql, "", false) != 0)
             {
                 System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
@@ -468,21 +468,21 @@ namespace EvviZo
         // Menu: 来店履歴ボタン
         public void btn_calling_history_Click(object sender, EventArgs e)
         {
-            ц.υ(this, sender, e);
+            FormHelpers.ShowCallingHistory(this, sender, e);
         }
 
         #region "来店履歴画面"
         // 来店履歴画面を閉じた時
         private void OnCallingHistoryClosed(object sender, EventArgs e)
         {
-            if (rlk != null)
+            if (_callingHistoryDialog != null)
             {
-                if (!rlk.IsDisposed)
+                if (!_callingHistoryDialog.IsDisposed)
                 {
-                    rlk.Dispose();
+                    _callingHistoryDialog.Dispose();
                 }
 
-                rlk = null;
+                _callingHistoryDialog = null;
             }
         }
         #endregion
@@ -491,23 +491,23 @@ namespace EvviZo
         // 画面左下の日付時刻ラベルを起動、更新開始
         private void StartClock()
         {
-            if (rll != null)
+            if (_clockTimer != null)
             {
-                rll.Stop();
-                rll.Dispose();
-                rll = null;
+                _clockTimer.Stop();
+                _clockTimer.Dispose();
+                _clockTimer = null;
             }
 
             // タイマー生成
-            rll = new System.Windows.Forms.Timer();
+            _clockTimer = new System.Windows.Forms.Timer();
             // 1000ミリ秒に設定
-            rll.Interval = 1000;
+            _clockTimer.Interval = 1000;
             // イベントを作成
-            rll.Tick += new EventHandler(UpdateClock);
+            _clockTimer.Tick += new EventHandler(UpdateClock);
             // とりあえず呼んでおく
             UpdateClock(null, null);
             // スタート
-            rll.Start();
+            _clockTimer.Start();
         }
 
         // 秒更新
@@ -548,7 +548,7 @@ namespace EvviZo
             }
             try
             {
-                hD();
+                RestorePcKarteDatabase();
             }
             catch (Exception)
             {
@@ -565,7 +565,7 @@ namespace EvviZo
             }
             try
             {
-                xdk();
+                ImportWorkbookToDatabase();
             }
             catch (Exception)
             {
@@ -633,19 +633,19 @@ namespace EvviZo
             }
 
             // テーブルがまだ作成されていない場合は作成する
-            if (!tables.Contains(global::w.ac.O)) r(command);
-            if (!tables.Contains(global::w.ac.n)) z(command);
-            if (!tables.Contains(global::w.ac.k)) q(command);
-            if (!tables.Contains(global::w.ac.C)) K(command);
-            if (!tables.Contains(global::w.ac.ob)) s(command);
-            if (!tables.Contains(global::w.ac.i)) d(command);
-            if (!tables.Contains(global::w.ac.l)) y(command);
-            if (!tables.Contains(global::w.ac.u)) rmv(command);
+            if (!tables.Contains(global::w.ac.O)) CreatePetTypeSectTable(command);
+            if (!tables.Contains(global::w.ac.n)) CreateMfeeTable(command);
+            if (!tables.Contains(global::w.ac.k)) CreateMfileTables(command);
+            if (!tables.Contains(global::w.ac.C)) CreateKartTable(command);
+            if (!tables.Contains(global::w.ac.ob)) CreateMstservTable(command);
+            if (!tables.Contains(global::w.ac.i)) CreateIdxTable(command);
+            if (!tables.Contains(global::w.ac.l)) CreateTaxsTable(command);
+            if (!tables.Contains(global::w.ac.u)) CreateReserveTable(command);
             string tableName = "";
-            if (!tables.Contains(global::w.ac.m)) X(command);
-            if (!tables.Contains(global::w.ac.P)) N(command);
+            if (!tables.Contains(global::w.ac.m)) CreateKindTable(command);
+            if (!tables.Contains(global::w.ac.P)) CreatePriceTable(command);
             tableName = global::w.ac.wa;
-            if (!tables.Contains(tableName)) j(command);
+            if (!tables.Contains(tableName)) CreatePersonTable(command);
             tableName = global::w.ac.ww;
             if (!tables.Contains(tableName)) rmy(command);
         }
@@ -683,30 +683,30 @@ namespace EvviZo
 
             // テーブルがまだ作成されていない場合は作成する
             if (!tables.Contains("TXKRN210CHARGECODE")) CreateChargeCodeTable(command);
-            if (!tables.Contains(global::w.ac.we)) H(command);
+            if (!tables.Contains(global::w.ac.we)) CreateTableTable(command);
             string tableName = "";
             tableName = global::w.ac.wy;
-            if (!tables.Contains(tableName)) t(command);
+            if (!tables.Contains(tableName)) CreatePassbookTable(command);
             tableName = global::w.ac.w1;
-            if (!tables.Contains(tableName)) M(command);
+            if (!tables.Contains(tableName)) CreateSr7renpaTable(command);
             tableName = global::w.ac.wt;
-            if (!tables.Contains(tableName)) E(command);
+            if (!tables.Contains(tableName)) CreateTlogTable(command);
             tableName = global::w.ac.wM;
-            if (!tables.Contains(tableName)) S(command);
+            if (!tables.Contains(tableName)) CreateTimsTable(command);
             tableName = global::w.ac.wE;
-            if (!tables.Contains(tableName)) rmw(command);
+            if (!tables.Contains(tableName)) CreateSysmTable(command);
             tableName = global::w.ac.wS;
-            if (!tables.Contains(tableName)) A(command);
+            if (!tables.Contains(tableName)) CreateDeptTable(command);
             tableName = global::w.ac.w2;
-            if (!tables.Contains(tableName)) rmx(command);
+            if (!tables.Contains(tableName)) CreateSysTable(command);
             tableName = global::w.ac.wX;
-            if (!tables.Contains(tableName)) wq(command);
+            if (!tables.Contains(tableName)) CreateOwnerNoTable(command);
             tableName = global::w.ac.wN;
-            if (!tables.Contains(tableName)) wK(command);
+            if (!tables.Contains(tableName)) CreateKaikeiKbnTable(command);
             tableName = global::w.ac.wA;
-            if (!tables.Contains(tableName)) ws(command);
+            if (!tables.Contains(tableName)) CreateOpeKbnTable(command);
             tableName = global::w.ac.wj;
-            if (!tables.Contains(tableName)) wd(command);
+            if (!tables.Contains(tableName)) CreateInOutKbnTable(command);
             tableName = global::w.ac.wJ;
             if (!tables.Contains(tableName)) J(command);
             tableName = global::w.ac.wV;

@@ -20,7 +20,7 @@ namespace EvviZo
         /// fixed order: a server or client tag, edition, install folder, user ID, version, and
         /// encrypted connection data. Readers depend on this order.
         /// </summary>
-        private void xdn()
+        private void WriteInformationFile()
         {
             string path = Path.GetFullPath((string)g.kk.achp());
 
@@ -31,7 +31,7 @@ namespace EvviZo
                 (string)g.kk.zae());
             // An edition outside the listed cases adds nothing here, but the separator after it is
             // still written, so the field count stays the same.
-            switch (rio)
+            switch (_productKind)
             {
                 case w.ac.ProductType.Light:
                     {
@@ -123,7 +123,7 @@ namespace EvviZo
             var version = GetType().Assembly.GetName().Version;
             builder.Append(
                 string.Format(
-                    (string)g.kk.achr(), version.Major, version.Minor, version.Build, version.Revision) + ris);
+                    (string)g.kk.achr(), version.Major, version.Minor, version.Build, version.Revision) + _statusText);
             builder.Append(
                 (string)g.kk.zae());
 
@@ -152,49 +152,49 @@ namespace EvviZo
         /// サーバー用DBの初期化
         /// </summary>
         /// <remarks></remarks>
-        private void h7()
+        private void InitializeServerDatabase()
         {
             // Upgrades touch the shared database, so only the server installation runs them;
             // client installations skip straight to the two steps that always run.
             if (IsServer == true)
             {
                 // Trial editions never reset the ND master data, even when w.ClinicSettings.d() is true.
-                if (w.ClinicSettings.d() == true && rio != w.ac.ProductType.Trial)
+                if (w.ClinicSettings.d() == true && _productKind != w.ac.ProductType.Trial)
                 {
-                    hW();
+                    ReloadNdMasterData();
                 }
 
                 // These steps run in a fixed sequence on every server start, so each one has to be
-                // safe to run again; hh and he check a marker first and return early once their
+                // safe to run again; RepairSalesRows and RepairPetRecords check a marker first and return early once their
                 // repair is recorded.
-                hh();
-                he();
-                h8();
-                hv();
-                hG();
-                hH();
-                hz();
-                hq();
-                hK();
-                hs();
-                hd();
-                xdi();
-                h1();
-                hM();
-                hE();
-                hS();
-                h2();
-                hX();
-                hA();
+                RepairSalesRows();
+                RepairPetRecords();
+                ExecuteSettingSql();
+                UpdateBloodExamInfoIDS();
+                UpdateInsPlanIDS();
+                UpdateCustIDS();
+                UpdateBloodFormat();
+                UpdateInsIDS();
+                ApplySetuyakuUpdate();
+                ClearYoubiValue();
+                ImportToDatabase();
+                CopyLogoFile();
+                SyncSpecData();
+                SyncPetSpecData();
+                FixServerDbAccess();
+                FixServerDbAccess2();
+                RunInsurancePlanTypeCorrection();
+                StoreServerMachineId();
+                EmptyUpdate();
             }
 
             // These two steps run on every installation, server or not, and always after any
             // upgrades.
-            hr();
-            ht();
+            RegisterPcNickname();
+            InitPetSysMonitor();
         }
 
-        private void hW()
+        private void ReloadNdMasterData()
         {
             // NDマスターデータをデータベースから再セット
             if (w.ClinicSettings.xip())
@@ -240,7 +240,7 @@ namespace EvviZo
         /// named by w.ac.M is listed, and result2 records whether the stored value under key
         /// w.ac.w9 reads as true.
         /// </summary>
-        private void hh()
+        private void RepairSalesRows()
         {
             string stockbp = w.ac.M;
 
@@ -467,10 +467,10 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// One-time repair of patient records with the same marker scheme as hh, keyed by w.ac.E.
+        /// One-time repair of patient records with the same marker scheme as RepairSalesRows, keyed by w.ac.E.
         /// It has two passes, and each pass runs in its own transaction.
         /// </summary>
-        private void he()
+        private void RepairPetRecords()
         {
             string stockbp = w.ac.E;
 
