@@ -11,7 +11,7 @@ namespace EvviZo
 		// FormDM.TB日付1_from_Leave, FormDM.TB日付1_to_Leave: is the text a valid date; on failure message holds the text shown to the user.
 		internal static bool DatePicker(string text, ref string message)
 		{
-			return global::w.EtcFunction.a(text, ref message);
+			return global::w.EtcFunction.CheckDate(text, ref message);
 		}
 
 		// FormDM.TB名字_MouseClick (the surname box's MouseClick)

@@ -171,7 +171,7 @@ namespace EvviZo
             {
                 return;
             }
-            if (global::w.EtcFunction.a(tbx.Text, ref err))
+            if (global::w.EtcFunction.CheckDate(tbx.Text, ref err))
             {
                 tbx.Text = Conversions.ToDate(tbx.Text).ToString("yyyy/MM/dd");
             }

@@ -3281,13 +3281,13 @@ namespace EvviZo
                         command.ExecuteNonQuery();
                     }
                     string now = DateAndTime.Now.ToString((string) global::g.kk.aaov());
-                    command.CommandText = global::w.EtcFunction.xhe(command, cust_number, custArg1, custArg2, custArg3);
+                    command.CommandText = global::w.EtcFunction.BuildCustomerInsertSql(command, cust_number, custArg1, custArg2, custArg3);
                     command.CommandText = command.CommandText + (string) global::g.kk.yyi();
                     this.ObjFormState.w = Conversions.ToInteger(command.ExecuteScalar());
                     textArray1 = new string[] { (string) global::g.kk.yyj(), global::w.ac.TBL_CUSTDATA, (string) global::g.kk.azgl(), EscapeSql(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname), (string) global::g.kk.azgm(), now, (string) global::g.kk.alby(), Conversions.ToString(this.ObjFormState.w), (string) global::g.kk.yqa() };
                     command.CommandText = string.Concat(textArray1);
                     command.ExecuteNonQuery();
-                    command.CommandText = global::w.EtcFunction.a(command, this.ObjFormState.w, petNumber, petArg1, petArg2);
+                    command.CommandText = global::w.EtcFunction.BuildPetInsertSql(command, this.ObjFormState.w, petNumber, petArg1, petArg2);
                     command.CommandText = command.CommandText + (string) global::g.kk.yyi();
                     int petId = Conversions.ToInteger(command.ExecuteScalar());
                     textArray1 = new string[] { (string) global::g.kk.yyj(), global::w.ac.TBL_PETDATA, (string) global::g.kk.azgn(), EscapeSql(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname), (string) global::g.kk.azgm(), now, (string) global::g.kk.abgs(), Conversions.ToString(petId), (string) global::g.kk.yqa() };

@@ -110,7 +110,7 @@ namespace EvviZo
 			foreach (TextBox dateBox in new TextBox[] { this.tbx_onsetdate1_pf, this.tbx_onsetdate2_pf })
 			{
 				string err = "";
-				if (dateBox.Text != "" && !global::w.EtcFunction.a(dateBox.Text, ref err))
+				if (dateBox.Text != "" && !global::w.EtcFunction.CheckDate(dateBox.Text, ref err))
 				{
 					MessageBox.Show(err, (string)global::g.kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					dateBox.Focus();

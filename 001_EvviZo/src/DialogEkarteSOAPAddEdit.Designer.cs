@@ -1776,19 +1776,19 @@ namespace EvviZo {
             }
             this._activeRichTextBox = ((System.Windows.Forms.RichTextBox)(sender));
             this._activeRichTextBox.BackColor = System.Drawing.Color.LemonChiffon;
-            global::w.EtcFunction.a(this._activeRichTextBox);
+            global::w.EtcFunction.GetClientLocation(this._activeRichTextBox);
             this._undoText = this._activeRichTextBox.Text;
             this._undoSelectionStart = this._activeRichTextBox.SelectionStart;
         }
         
         private void RichTextBox_Validating(object sender, System.ComponentModel.CancelEventArgs e) {
-            this._caretPoint = global::w.EtcFunction.xes();
+            this._caretPoint = global::w.EtcFunction.GetCaretPosition();
         }
         
         private void RichTextBox_Leave(object sender, System.EventArgs e) {
             this._activeRichTextBox = ((System.Windows.Forms.RichTextBox)(sender));
             this._activeRichTextBox.BackColor = System.Drawing.SystemColors.Window;
-            global::w.EtcFunction.w(this._activeRichTextBox);
+            global::w.EtcFunction.HideCaretOnLeave(this._activeRichTextBox);
         }
         
         private int GetLineCount(string text) {
@@ -1874,7 +1874,7 @@ namespace EvviZo {
         private void TextBox_Leave(object sender, System.EventArgs e) {
             if ((this._activeTextBox != null)) {
                 this._activeTextBox.BackColor = System.Drawing.SystemColors.Window;
-                global::w.EtcFunction.w(this._activeTextBox);
+                global::w.EtcFunction.HideCaretOnLeave(this._activeTextBox);
             }
         }
         
@@ -1890,22 +1890,22 @@ namespace EvviZo {
         private void PhraseGrid_Enter(object sender, System.EventArgs e) {
             if ((this._activeTextBox != null)) {
                 this._activeTextBox.BackColor = System.Drawing.Color.LemonChiffon;
-                global::w.EtcFunction.a(this._activeTextBox, this._caretPoint);
+                global::w.EtcFunction.SetCaretPosition(this._activeTextBox, this._caretPoint);
             }
             if ((this._activeRichTextBox != null)) {
                 this._activeRichTextBox.BackColor = System.Drawing.Color.LemonChiffon;
-                global::w.EtcFunction.a(this._activeRichTextBox, this._caretPoint);
+                global::w.EtcFunction.SetCaretPosition(this._activeRichTextBox, this._caretPoint);
             }
         }
         
         private void PhraseGrid_Leave(object sender, System.EventArgs e) {
             if ((this._activeTextBox != null)) {
                 this._activeTextBox.BackColor = System.Drawing.SystemColors.Window;
-                global::w.EtcFunction.w(this._activeTextBox);
+                global::w.EtcFunction.HideCaretOnLeave(this._activeTextBox);
             }
             if ((this._activeRichTextBox != null)) {
                 this._activeRichTextBox.BackColor = System.Drawing.SystemColors.Window;
-                global::w.EtcFunction.w(this._activeRichTextBox);
+                global::w.EtcFunction.HideCaretOnLeave(this._activeRichTextBox);
             }
         }
         
@@ -1922,7 +1922,7 @@ namespace EvviZo {
         }
         
         private void TextBox_Validating(object sender, System.ComponentModel.CancelEventArgs e) {
-            this._caretPoint = global::w.EtcFunction.xes();
+            this._caretPoint = global::w.EtcFunction.GetCaretPosition();
         }
         
         private void TextBox_Click(object sender, System.EventArgs e) {

@@ -448,7 +448,7 @@ namespace EvviZo
 
         private void tbx_name_Validating(object sender, System.ComponentModel.CancelEventArgs e)
         {
-            m_point0 = global::w.EtcFunction.xes();
+            m_point0 = global::w.EtcFunction.GetCaretPosition();
         }
 
         private void rbtn_unit_KeyPress(object sender, KeyPressEventArgs e)

@@ -1271,11 +1271,11 @@ namespace EvviZo
 		private void wm()
 		{
 			is_web_ok = true;
-			result_str1 = global::w.EtcFunction.F(response_text, key_03);
-			result_str2 = global::w.EtcFunction.F(response_text, key_04);
-			result_str3 = global::w.EtcFunction.F(response_text, key_05);
-			result_str4 = global::w.EtcFunction.F(response_text, key_06);
-			result_str5 = global::w.EtcFunction.F(response_text, key_07);
+			result_str1 = global::w.EtcFunction.GetResultValue(response_text, key_03);
+			result_str2 = global::w.EtcFunction.GetResultValue(response_text, key_04);
+			result_str3 = global::w.EtcFunction.GetResultValue(response_text, key_05);
+			result_str4 = global::w.EtcFunction.GetResultValue(response_text, key_06);
+			result_str5 = global::w.EtcFunction.GetResultValue(response_text, key_07);
 			spec_ins.web_result = true;
 			spec_ins.method = (string)kk.yhw();
 			spec_ins.approval_dtime = DateAndTime.Now.ToString((string)kk.alii());
@@ -1297,9 +1297,9 @@ namespace EvviZo
 			is_web_ok = true;
 			spec_ins.web_result = false;
 			spec_ins.approval_no = "";
-			spec_ins.msg1 = global::w.EtcFunction.F(response_text, key_05);
-			spec_ins.msg2 = global::w.EtcFunction.F(response_text, key_06);
-			spec_ins.msg3 = global::w.EtcFunction.F(response_text, key_07);
+			spec_ins.msg1 = global::w.EtcFunction.GetResultValue(response_text, key_05);
+			spec_ins.msg2 = global::w.EtcFunction.GetResultValue(response_text, key_06);
+			spec_ins.msg3 = global::w.EtcFunction.GetResultValue(response_text, key_07);
 		}
 
 		// 接続できなかった: 手入力にする

@@ -2210,9 +2210,9 @@ namespace EvviZo
 				// The first key must give the matching value before the second key is looked at.
 				// Any other value, including a missing file that leaves response_text empty, marks
 				// the web call as failed.
-				if (Operators.CompareString(global::w.EtcFunction.F(response_text, key_01), (string)kk.adtb(), false) == 0)
+				if (Operators.CompareString(global::w.EtcFunction.GetResultValue(response_text, key_01), (string)kk.adtb(), false) == 0)
 				{
-					if (Operators.CompareString(global::w.EtcFunction.F(response_text, key_02), (string)kk.adtb(), false) == 0)
+					if (Operators.CompareString(global::w.EtcFunction.GetResultValue(response_text, key_02), (string)kk.adtb(), false) == 0)
 					{
 						wm();
 					}

@@ -849,7 +849,7 @@ namespace EvviZo
 			Cursor = Cursors.Default;
 			ChangeApprovalNO();
 			List<string> sales_no_list = new List<string>();
-			if (Operators.CompareString(global::w.EtcFunction.F(web_result, fixed_text01), (string)global::g.kk.adtb(), false) != 0)
+			if (Operators.CompareString(global::w.EtcFunction.GetResultValue(web_result, fixed_text01), (string)global::g.kk.adtb(), false) != 0)
 			{
 				GetSpecInsOnlineCode();
 			}
@@ -869,7 +869,7 @@ namespace EvviZo
 			Cursor = Cursors.Default;
 			ChangeApprovalNO();
 			List<string> sales_no_list = new List<string>();
-			if (Operators.CompareString(global::w.EtcFunction.F(web_result, fixed_text01), (string)global::g.kk.adtb(), false) != 0)
+			if (Operators.CompareString(global::w.EtcFunction.GetResultValue(web_result, fixed_text01), (string)global::g.kk.adtb(), false) != 0)
 			{
 				GetSpecInsOnlineCode();
 			}
@@ -882,7 +882,7 @@ namespace EvviZo
 
 		private void SetApprovalNo()
 		{
-			approval_no = global::w.EtcFunction.F(web_result, web_result_key);
+			approval_no = global::w.EtcFunction.GetResultValue(web_result, web_result_key);
 			method = (string)global::g.kk.yhw();
 			approval_dtime = DateAndTime.Now.ToString((string)global::g.kk.alii());
 			lbl_approval_no.Text = approval_no;

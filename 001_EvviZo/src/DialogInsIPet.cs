@@ -932,8 +932,8 @@ namespace EvviZo
 
                 if (global::w.ClinicSettings.xks())
                 {
-                    global::w.EtcFunction.rqk = (string)global::g.kk.awzd();
-                    global::w.EtcFunction.rql = (string)global::g.kk.agxy();
+                    global::w.EtcFunction.test_worker = (string)global::g.kk.awzd();
+                    global::w.EtcFunction.test_model = (string)global::g.kk.agxy();
                 }
 
                 // Insertion goes through the account child form after the optional global fields
@@ -1350,7 +1350,7 @@ namespace EvviZo
         private bool CanChangeApprovalNO(ref System.Collections.Generic.List<string> sales_no_list)
         {
             bool flag = false;
-            string temp_apno = global::w.EtcFunction.F(web_result, web_result_key);
+            string temp_apno = global::w.EtcFunction.GetResultValue(web_result, web_result_key);
             if (Operators.CompareString(temp_apno, "", false) != 0)
             {
                 var con2 = new SqlConnection(global::w.ac.ConnectionString1);
@@ -1421,7 +1421,7 @@ namespace EvviZo
         private bool CanChangeApprovalNO(int sales_no, ref System.Collections.Generic.List<string> sales_no_list)
         {
             bool flag = false;
-            string temp_apno = global::w.EtcFunction.F(web_result, web_result_key);
+            string temp_apno = global::w.EtcFunction.GetResultValue(web_result, web_result_key);
             if (Operators.CompareString(temp_apno, "", false) != 0)
             {
                 var con2 = new SqlConnection(global::w.ac.ConnectionString1);

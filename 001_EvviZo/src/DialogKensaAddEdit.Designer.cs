@@ -947,7 +947,7 @@ namespace EvviZo {
 
         private void SetTextBoxEvents(System.Windows.Forms.TextBox d) {
             d.Enter += new System.EventHandler(global::w.EtcFunction.ChangeControlBackColor_Enter);
-            d.Enter += new System.EventHandler(global::w.EtcFunction.a);
+            d.Enter += new System.EventHandler(global::w.EtcFunction.SelectText);
             d.Leave += new System.EventHandler(global::w.EtcFunction.ChangeControlBackColor_Leave);
             d.KeyDown += new System.Windows.Forms.KeyEventHandler(global::w.EtcFunction.EnterKeyChangeTabKey);
             d.TextChanged += new System.EventHandler(global::w.EtcFunction.TextBoxTextChangedCheck);

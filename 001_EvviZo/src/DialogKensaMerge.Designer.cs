@@ -641,7 +641,7 @@ namespace EvviZo
             string text = "";
             if (Operators.CompareString(textBox.Text, "", false) != 0)
             {
-                if (global::w.EtcFunction.a(textBox.Text, ref text))
+                if (global::w.EtcFunction.CheckDate(textBox.Text, ref text))
                 {
                     TextBox textBox2 = textBox;
                     DateTime dateTime = Conversions.ToDate(textBox.Text);

@@ -130,7 +130,7 @@ namespace EvviZo
                         GlobalFree(hDevMode);
                     }
                 }
-                File.WriteAllBytes(global::w.EtcFunction.c(this.printerName, this.registeredName), buffer);
+                File.WriteAllBytes(global::w.EtcFunction.GetLayoutFilePath(this.printerName, this.registeredName), buffer);
             }
             catch (Exception)
             {

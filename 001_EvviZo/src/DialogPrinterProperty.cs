@@ -472,12 +472,12 @@ namespace EvviZo
         /// </summary>
         private IntPtr GetDEVMODE(string printerName, string printerSetKey)
         {
-            string text = global::w.EtcFunction.c(printerName, printerSetKey);
+            string text = global::w.EtcFunction.GetLayoutFilePath(printerName, printerSetKey);
             if (!File.Exists(text))
             {
                 // The fallback path is used only when the first file is absent. It is not used
                 // when the first file exists but cannot be read.
-                text = global::w.EtcFunction.g(printerName, this.registeredName);
+                text = global::w.EtcFunction.GetSharedLayoutFilePath(printerName, this.registeredName);
             }
             IntPtr result = IntPtr.Zero;
             if (File.Exists(text))

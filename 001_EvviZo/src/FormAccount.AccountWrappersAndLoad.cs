@@ -1212,11 +1212,11 @@ namespace EvviZo
 
         private void ReturnToHome(object sender, EventArgs e)
         {
-            // w.EtcFunction.b() always runs. w.EtcFunction.d() follows only when w.EtcFunction.xhn() reports true.
+            // w.EtcFunction.b() always runs. w.EtcFunction.CloseSubDisplays() follows only when w.EtcFunction.IsSubDisplayConnected() reports true.
             global::w.EtcFunction.b();
-            if (global::w.EtcFunction.xhn())
+            if (global::w.EtcFunction.IsSubDisplayConnected())
             {
-                global::w.EtcFunction.d();
+                global::w.EtcFunction.CloseSubDisplays();
             }
 
             // kup is cleared before the form hides, so it does not carry over into the home

@@ -262,7 +262,7 @@ namespace EvviZo
             var textBox2_ = (TextBox)sender;
             var strErrMsg_ = "";
 
-            if (global::w.EtcFunction.a(textBox2_.Text, ref strErrMsg_))
+            if (global::w.EtcFunction.CheckDate(textBox2_.Text, ref strErrMsg_))
             {
                 var tempVar = textBox2_;
                 DateTime date_ = Conversions.ToDate(textBox2_.Text);
@@ -385,7 +385,7 @@ namespace EvviZo
         {
             var textBox5_ = (TextBox)sender;
             var strErrMsg_ = "";
-            if (global::w.EtcFunction.a(textBox5_.Text, ref strErrMsg_))
+            if (global::w.EtcFunction.CheckDate(textBox5_.Text, ref strErrMsg_))
             {
                 var tempVar = textBox5_;
                 DateTime date_ = Conversions.ToDate(textBox5_.Text);

@@ -187,7 +187,7 @@ namespace EvviZo
                     if (value != null)
                     {
                         string text7 = Conversions.ToString(value);
-                        string path = EtcFunction.c(text7, text4);
+                        string path = EtcFunction.GetLayoutFilePath(text7, text4);
                         if (File.Exists(path))
                         {
                             result = true;
@@ -283,7 +283,7 @@ namespace EvviZo
                 else
                 {
                     string text4 = Conversions.ToString(value);
-                    string path = EtcFunction.c(text4, text);
+                    string path = EtcFunction.GetLayoutFilePath(text4, text);
                     if (!File.Exists(path))
                     {
                         MessageBox.Show((string)kk.arqm(), (string)kk.arqn(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
@@ -326,7 +326,7 @@ namespace EvviZo
                     string text2 = settings[3];
                     string s3 = settings[4];
                     string s4 = settings[5];
-                    string p = EtcFunction.rqs(text);
+                    string p = EtcFunction.GetLayoutByPaper(text);
                     intPtr = EtcFunction.LoadLayoutFile(s, p);
                     System.Drawing.Printing.PrinterSettings printerSettings = null;
                     if (intPtr == IntPtr.Zero)

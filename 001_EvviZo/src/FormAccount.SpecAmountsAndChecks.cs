@@ -550,7 +550,7 @@ namespace EvviZo
 		{
 			System.Windows.Forms.TextBox dateBox = (System.Windows.Forms.TextBox) sender;
 			string errorMessage = "";
-			if(global::w.EtcFunction.a(dateBox.Text, ref errorMessage))
+			if(global::w.EtcFunction.CheckDate(dateBox.Text, ref errorMessage))
 			{
 				System.Windows.Forms.TextBox target = dateBox;
 				System.DateTime date = Conversions.ToDate(dateBox.Text);

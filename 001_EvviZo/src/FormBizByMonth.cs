@@ -370,7 +370,7 @@ namespace EvviZo
         {
             TextBox tbx = (TextBox)sender;
             string errorMessage = "";
-            if (global::w.EtcFunction.w(tbx.Text, ref errorMessage))
+            if (global::w.EtcFunction.CheckMonth(tbx.Text, ref errorMessage))
             {
                 tbx.Text = Conversions.ToDate(tbx.Text).ToString((string)global::g.kk.abna());
                 tbx.SelectionStart = tbx.Text.Length;

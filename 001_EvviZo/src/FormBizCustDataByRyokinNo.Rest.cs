@@ -101,7 +101,7 @@ namespace EvviZo
         private void date_leave(TextBox tbx)
         {
             string err = "";
-            if (global::w.EtcFunction.a(tbx.Text, ref err))
+            if (global::w.EtcFunction.CheckDate(tbx.Text, ref err))
             {
                 tbx.Text = Conversions.ToDate(tbx.Text).ToString("yyyy/MM/dd");
             }

@@ -256,7 +256,7 @@ namespace EvviZo
 			System.Drawing.Point location = dropDown.Location;
 			mun = dropDown.is_new_today;
 			muo = dropDown.is_new_setday;
-			w.EtcFunction.x(dropDown);
+			w.EtcFunction.ReleaseDialog(dropDown);
 
 			//今日を選択した。
 			if (mun)
@@ -369,7 +369,7 @@ namespace EvviZo
 			mun = dropDown.jxl;
 			muo = dropDown.jxm;
 			bool isListSelected = dropDown.jxn;
-			w.EtcFunction.x(dropDown);
+			w.EtcFunction.ReleaseDialog(dropDown);
 
 			//今日を選択した。
 			if (mun)

@@ -987,7 +987,7 @@ namespace EvviZo
 			bool flag = global::w.EtcFunction.xhh();
 			if (flag)
 			{
-				global::w.EtcFunction.w(this);
+				global::w.EtcFunction.HideCaretOnLeave(this);
 			}
 			else
 			{

@@ -463,7 +463,7 @@ namespace EvviZo
 					wA(num);
 				}
 
-				global::w.EtcFunction.x((System.Windows.Forms.Form) dialogKyokenAddEdit);
+				global::w.EtcFunction.ReleaseDialog((System.Windows.Forms.Form) dialogKyokenAddEdit);
 			}
 			catch (System.Exception ex)
 			{
@@ -644,7 +644,7 @@ namespace EvviZo
 							wa(num);
 						}
 
-						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogFilariaExamAdd);
+						global::w.EtcFunction.ReleaseDialog((System.Windows.Forms.Form) dialogFilariaExamAdd);
 					}
 				}
 			}
@@ -689,7 +689,7 @@ namespace EvviZo
 							wc(num);
 						}
 
-						global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNekoExamAdd);
+						global::w.EtcFunction.ReleaseDialog((System.Windows.Forms.Form) dialogNekoExamAdd);
 					}
 				}
 			}
@@ -766,7 +766,7 @@ namespace EvviZo
 						wQ(num);
 					}
 
-					global::w.EtcFunction.x((System.Windows.Forms.Form) dialogNyoExamAddEdit);
+					global::w.EtcFunction.ReleaseDialog((System.Windows.Forms.Form) dialogNyoExamAddEdit);
 				}
 			}
 		}

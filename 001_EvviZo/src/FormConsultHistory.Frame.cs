@@ -749,7 +749,7 @@ namespace EvviZo
                         }
                     }
 
-                    global::w.EtcFunction.x(dialog);
+                    global::w.EtcFunction.ReleaseDialog(dialog);
                 }
                 else if (dialog.is_edited)
                 {

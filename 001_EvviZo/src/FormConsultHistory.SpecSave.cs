@@ -112,7 +112,7 @@ namespace EvviZo
                         {
                             if (global::w.ClinicSettings.xks())
                             {
-                                beforeText = global::w.EtcFunction.xid(specId);
+                                beforeText = global::w.EtcFunction.GetSpecSummaryText(specId);
                             }
                             if (!global::w.EtcFunction.LockSpec(specId))
                             {
@@ -196,7 +196,7 @@ namespace EvviZo
                     {
                         int recordId = mta.w;
                         string recordKey = mta.aao;
-                        afterText = global::w.EtcFunction.xid(specId);
+                        afterText = global::w.EtcFunction.GetSpecSummaryText(specId);
                         global::w.EtcFunction.a(recordId, recordKey, specId, (string)g.aode(), (string)g.aodf(), (string)g.yvs(), beforeText, afterText, 0m);
                     }
                     catch (Exception ex2)

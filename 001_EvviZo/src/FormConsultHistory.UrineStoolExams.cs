@@ -108,7 +108,7 @@ namespace EvviZo
 						displayBenCurrent(iRowInd);
 					}
 
-					w.EtcFunction.x(dlg);
+					w.EtcFunction.ReleaseDialog(dlg);
 				}
 			}
 		}

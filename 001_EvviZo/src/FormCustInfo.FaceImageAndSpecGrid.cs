@@ -458,7 +458,7 @@ namespace EvviZo
 					string specSummary = "";
 					if (global::w.ClinicSettings.xks())
 					{
-						specSummary = global::w.EtcFunction.xid(specId);
+						specSummary = global::w.EtcFunction.GetSpecSummaryText(specId);
 					}
 					try
 					{

@@ -358,7 +358,7 @@ namespace EvviZo
 	    }
 
 	    private string wyn(object ao_date) {
-	        string ls_date = global::w.EtcFunction.xgm(ao_date);
+	        string ls_date = global::w.EtcFunction.ToCompactDate(ao_date);
 
 	        return ls_date;
 	    }
@@ -368,7 +368,7 @@ namespace EvviZo
 	
 	        // Uses the same Light product check as the other external links before sending.
 	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ClinicSettings.xis()) {
-	            global::w.EtcFunction.xfb(as_value);
+	            global::w.EtcFunction.OutputSugodaseCR(as_value);
 	        }
 	
 	    }
@@ -376,7 +376,7 @@ namespace EvviZo
 	    // ラボクオールCR連携
 	    private void __na9c7d3f3c1a0267175cb4b6f(int an_value) {
 	        if (global::w.ClinicSettings.xix()) {
-	            global::w.EtcFunction.xgb(an_value);
+	            global::w.EtcFunction.OutputLaboQualCR(an_value);
 	        }
 	    }
 
@@ -384,7 +384,7 @@ namespace EvviZo
 	    private void __n8241649609f88ccd2a0a5b23(int an_value)
 	    {
 	        if (global::w.ClinicSettings.xjc()) {
-	            global::w.EtcFunction.rqu(an_value);
+	            global::w.EtcFunction.OutputPeppy(an_value);
 	        }
 
 	    }

@@ -366,7 +366,7 @@ namespace EvviZo
 
 
                         if (File.Exists(s))
-                            e.xfq(s);
+                            e.DeleteWorkFile(s);
 
 
                         using (var prc = new Process())
@@ -450,7 +450,7 @@ namespace EvviZo
 
 
                 if (File.Exists(s))
-                    e.xfq(s);
+                    e.DeleteWorkFile(s);
 
 
                 using (var prc = new Process())

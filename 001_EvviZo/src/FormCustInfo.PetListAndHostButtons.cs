@@ -16,7 +16,7 @@ namespace EvviZo
     {
         private void ntf(string custId, bool includeAll = false)
         {
-            global::w.EtcFunction.xgr(custId);
+            global::w.EtcFunction.SetSelectedCustNo(custId);
             try
             {
                 this.nqv.Clear();

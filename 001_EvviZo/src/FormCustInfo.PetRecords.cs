@@ -416,7 +416,7 @@ namespace EvviZo
 
                             if (global::w.ClinicSettings.xis())
                             {
-                                global::w.EtcFunction.xfb(customer_no_split);
+                                global::w.EtcFunction.OutputSugodaseCR(customer_no_split);
                             }
                             __na9c7d3f3c1a0267175cb4b6f(customer_id_split);
                         }

@@ -138,7 +138,7 @@ namespace EvviZo
 		private void SendLinkUpdate(int first, int second)
 		{
 			if (global::w.ClinicSettings.xkh()) {
-				global::w.EtcFunction.a(first, second);
+				global::w.EtcFunction.CreateRecordInfoFile(first, second);
 			}
 		}
 		

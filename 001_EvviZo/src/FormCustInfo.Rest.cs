@@ -2531,7 +2531,7 @@ namespace EvviZo
 		private void tF(object sender, EventArgs e)
 		{
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
-			global::w.EtcFunction.xht(nqu.aao);
+			global::w.EtcFunction.SetNextKarteNo(nqu.aao);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			zR(sender, e);
 		}

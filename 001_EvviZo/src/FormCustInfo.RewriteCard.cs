@@ -419,7 +419,7 @@ namespace EvviZo
             }
             finally
             {
-                global::w.EtcFunction.xfq(path);
+                global::w.EtcFunction.DeleteWorkFile(path);
             }
         }
 

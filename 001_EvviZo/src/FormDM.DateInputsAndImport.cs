@@ -139,7 +139,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 // ouw is cleared once used, so a stale value cannot be restored in a later field.
@@ -171,7 +171,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -200,7 +200,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -229,7 +229,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -258,7 +258,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -287,7 +287,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -316,7 +316,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";
@@ -345,7 +345,7 @@ namespace EvviZo
             }
 
             string strMsg = "";
-            if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
+            if (global::w.EtcFunction.CheckDate(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
                 ouw = "";

@@ -652,7 +652,7 @@ namespace EvviZo
         }
         private void a(TextBox txtFrom, TextBox txtTo)
         {
-            string TextBoxDate1 = EtcFunction.x(txtFrom.Text);
+            string TextBoxDate1 = EtcFunction.ToFullDate(txtFrom.Text);
             if (Operators.CompareString(TextBoxDate1, "", false) != 0)
             {
                 TextBox obj2 = txtTo;

@@ -570,7 +570,7 @@ namespace EvviZo
 			}
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
-			global::w.EtcFunction.xht(karte_no);
+			global::w.EtcFunction.SetNextKarteNo(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			FormHidingEventRaise(this, null);
 		}
@@ -760,10 +760,10 @@ namespace EvviZo
 			DispVisitorList();
 			global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrq()));
 			if (listFlag) {
-				global::w.EtcFunction.a(AddedKarteNoList_at_AddButton);
+				global::w.EtcFunction.OutputSugodaseCR(AddedKarteNoList_at_AddButton);
 			}
 			if (global::w.ClinicSettings.xix()) {
-				global::w.EtcFunction.xfr(dlg.cust_no);
+				global::w.EtcFunction.OutputLaboQualCR(dlg.cust_no);
 			}
 			if (global::w.ClinicSettings.xjc()) {
 				try {
@@ -775,7 +775,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
+						global::w.EtcFunction.OutputPeppy(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -791,7 +791,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
+						global::w.EtcFunction.CreateRecordInfoFile(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -809,7 +809,7 @@ namespace EvviZo
 				com.Transaction = con.BeginTransaction();
 				try {
 					string now = DateAndTime.Now.ToString((string)global::g.kk.zfl());
-					com.CommandText = global::w.EtcFunction.xhe(com, cust_no, cust_name_family, cust_name_first, now);
+					com.CommandText = global::w.EtcFunction.BuildCustomerInsertSql(com, cust_no, cust_name_family, cust_name_first, now);
 					com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 					int customer_id = Conversions.ToInteger(com.ExecuteScalar());
 
@@ -842,7 +842,7 @@ namespace EvviZo
 						AddedKarteNoList_at_AddButton.Add(karte_no);
 					}
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
-						com.CommandText = global::w.EtcFunction.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.EtcFunction.BuildPetInsertSql(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();
@@ -898,10 +898,10 @@ namespace EvviZo
 				DispVisitorList();
 			}
 			if (listFlag) {
-				global::w.EtcFunction.a(AddedKarteNoList_at_AddButton);
+				global::w.EtcFunction.OutputSugodaseCR(AddedKarteNoList_at_AddButton);
 			}
 			if (global::w.ClinicSettings.xix()) {
-				global::w.EtcFunction.xgb(Conversions.ToInteger(dlg.customer_id));
+				global::w.EtcFunction.OutputLaboQualCR(Conversions.ToInteger(dlg.customer_id));
 			}
 			if (global::w.ClinicSettings.xjc()) {
 				try {
@@ -913,7 +913,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
+						global::w.EtcFunction.OutputPeppy(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -929,7 +929,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
+						global::w.EtcFunction.CreateRecordInfoFile(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -961,7 +961,7 @@ namespace EvviZo
 					List<string> karteNos = GetNextKarteNoList(customer_id, pet_name_list.Count);
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
 						string karte_no = karteNos[idx];
-						com.CommandText = global::w.EtcFunction.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.EtcFunction.BuildPetInsertSql(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();

@@ -455,16 +455,16 @@ namespace EvviZo
             {
                 // The reminder tool is only started when its file exists. Otherwise the path is
                 // shown and nothing runs.
-                if (!File.Exists(global::w.EtcFunction.rqi))
+                if (!File.Exists(global::w.EtcFunction.helper_app_path))
                 {
-                    string msg = "" + global::w.EtcFunction.rqi + "";
+                    string msg = "" + global::w.EtcFunction.helper_app_path + "";
                     MessageBox.Show(msg, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return;
                 }
                 // The wait cursor is reset in finally, so it is restored after an error as well as
                 // after the launch.
                 this.Cursor = Cursors.WaitCursor;
-                global::w.EtcFunction.rqx();
+                global::w.EtcFunction.StartHelperApp();
             }
             catch (Exception ex)
             {

@@ -23,7 +23,7 @@ namespace EvviZo {
             string msg = "";
 
             // Yyyymm項目のバリチェック
-            if (global::w.EtcFunction.a(txbYyyyMm.Text, ref msg)) {
+            if (global::w.EtcFunction.CheckDate(txbYyyyMm.Text, ref msg)) {
                 txbYyyyMm.Text = Conversions.ToDate(txbYyyyMm.Text).ToString((string)global::g.kk.ydn());
                 K(false);
             }

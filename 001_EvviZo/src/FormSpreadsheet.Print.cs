@@ -511,7 +511,7 @@ namespace EvviZo
             string err = "";
             if (Operators.CompareString(obj.Text, "", false) != 0)
             {
-                if (global::w.EtcFunction.a(obj.Text, ref err))
+                if (global::w.EtcFunction.CheckDate(obj.Text, ref err))
                 {
                     obj.Text = Conversions.ToDate(obj.Text).ToString(kk.ydn());
                     rbe = "";
@@ -571,7 +571,7 @@ namespace EvviZo
             string err = "";
             if (Operators.CompareString(obj.Text, "", false) != 0)
             {
-                if (global::w.EtcFunction.a(obj.Text, ref err))
+                if (global::w.EtcFunction.CheckDate(obj.Text, ref err))
                 {
                     obj.Text = Conversions.ToDate(obj.Text).ToString(kk.ydn());
                     rbe = "";

@@ -432,7 +432,7 @@ namespace EvviZo
 			if (rkz.Count > 2 && rkz[rkz.Count - 2] == 13 & rkz[rkz.Count - 1] == 10)
 			{
 				rla = Encoding.GetEncoding(global::g.kk.adnr()).GetString(rkz.ToArray());
-				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rla);
+				global::w.EtcFunction.WriteTextLog(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rla);
 				if (rla.StartsWith(global::g.kk.adnv()))
 				{
 					// DataReceived runs on a worker thread, so display work is marshalled to the
@@ -459,7 +459,7 @@ namespace EvviZo
 			if (rlb.Count > 2 && rlb[rlb.Count - 2] == 13 & rlb[rlb.Count - 1] == 10)
 			{
 				rlc = Encoding.GetEncoding(global::g.kk.adnr()).GetString(rlb.ToArray());
-				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rlc);
+				global::w.EtcFunction.WriteTextLog(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + rlc);
 				if (rlc.StartsWith(global::g.kk.adnu()))
 				{
 					Invoke(new Delegate_DispCalling(this.wm), rlc);

@@ -12,10 +12,10 @@ namespace EvviZo
     {
         private void Wn()
         {
-            m_mac_or_ip_addr = EtcFunction.z();
+            m_mac_or_ip_addr = EtcFunction.GetMacAddress();
             if (Operators.CompareString(m_mac_or_ip_addr, "", false) == 0)
             {
-                m_mac_or_ip_addr = EtcFunction.q();
+                m_mac_or_ip_addr = EtcFunction.GetIpAddress();
             }
 
             var nicknameTable = new DataTable();
@@ -114,7 +114,7 @@ namespace EvviZo
                 readConnection?.Dispose();
             }
 
-            string currentId = EtcFunction.z();
+            string currentId = EtcFunction.GetMacAddress();
             if (Operators.CompareString(storedId, "", false) == 0)
             {
                 var insertConnection = new SqlConnection(ac.ConnectionString1);

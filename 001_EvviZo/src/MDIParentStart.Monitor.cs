@@ -133,7 +133,7 @@ namespace EvviZo
 
 		private void OnPetSysMonitorFile(object sender, FileSystemEventArgs e)
 		{
-			global::w.EtcFunction.xii(DateAndTime.Now.ToString() + " " + e.ChangeType.ToString() + " " + e.FullPath);
+			global::w.EtcFunction.WriteTextLog(DateAndTime.Now.ToString() + " " + e.ChangeType.ToString() + " " + e.FullPath);
 		}
 	}
 }

@@ -14,7 +14,7 @@ namespace EvviZo
         // A typed date: true when it reads as a date, else message says why.
         internal static bool str2cal(string text, ref string message)
         {
-            return global::w.EtcFunction.a(text, ref message);
+            return global::w.EtcFunction.CheckDate(text, ref message);
         }
     }
 }

@@ -31,7 +31,7 @@ namespace EvviZo
 			if (box.Text != "" && Operators.CompareString(box.Text, this._beforeOnsetDateText, false) != 0)
 			{
 				string err = "";
-				if (!global::w.EtcFunction.a(box.Text, ref err))
+				if (!global::w.EtcFunction.CheckDate(box.Text, ref err))
 				{
 					MessageBox.Show(err, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					box.Text = this._beforeOnsetDateText;

@@ -233,20 +233,20 @@ namespace w
             ds_ins.web_result = true;
             ds_ins.method = (string)global::g.kk.yhw();
             ds_ins.approval_dtime = DateAndTime.Now.ToString(Conversions.ToString(global::g.kk.alii()));
-            ds_ins.approval_no = EtcFunction.F(web_data, key_item3);
-            string rate = EtcFunction.F(web_data, key_item4);
+            ds_ins.approval_no = EtcFunction.GetResultValue(web_data, key_item3);
+            string rate = EtcFunction.GetResultValue(web_data, key_item4);
             if (Versioned.IsNumeric(rate))
             {
                 ds_ins.coverage_rate_fromweb = Conversions.ToInteger(rate);
             }
-            string limit = EtcFunction.F(web_data, key_item5);
+            string limit = EtcFunction.GetResultValue(web_data, key_item5);
             if (Versioned.IsNumeric(limit))
             {
                 ds_ins.payment_limit = Conversions.ToInteger(limit);
             }
-            ds_ins.msg1 = EtcFunction.F(web_data, key_item6);
-            ds_ins.msg2 = EtcFunction.F(web_data, key_item7);
-            ds_ins.msg3 = EtcFunction.F(web_data, key_item8);
+            ds_ins.msg1 = EtcFunction.GetResultValue(web_data, key_item6);
+            ds_ins.msg2 = EtcFunction.GetResultValue(web_data, key_item7);
+            ds_ins.msg3 = EtcFunction.GetResultValue(web_data, key_item8);
             refresh_display();
             update_account_form();
         }
@@ -257,8 +257,8 @@ namespace w
             web_connected = true;
             ds_ins.web_result = false;
             ds_ins.approval_no = "";
-            ds_ins.msg1 = EtcFunction.F(web_data, key_item9);
-            ds_ins.msg2 = EtcFunction.F(web_data, key_item10);
+            ds_ins.msg1 = EtcFunction.GetResultValue(web_data, key_item9);
+            ds_ins.msg2 = EtcFunction.GetResultValue(web_data, key_item10);
             ds_ins.msg3 = "";
             refresh_display();
             update_account_form();

@@ -1132,10 +1132,10 @@ namespace w
                 read_web_result_file();
                 // A status other than the expected value is treated as a failed connection and
                 // switches the dialog to manual entry through set_web_failed.
-                string web = global::w.EtcFunction.F(web_data, key_web_status);
+                string web = global::w.EtcFunction.GetResultValue(web_data, key_web_status);
                 if ((Operators.CompareString(web, (string)global::g.kk.adtb(), false) == 0))
                 {
-                    string WebResult = global::w.EtcFunction.F(web_data, key_web_result);
+                    string WebResult = global::w.EtcFunction.GetResultValue(web_data, key_web_result);
                     if ((Operators.CompareString(WebResult, (string)global::g.kk.adtb(), false) == 0))
                     {
                         show_web_data();
@@ -1225,8 +1225,8 @@ namespace w
             lbl_url_yahoo.Visible = true;
             if (ClinicSettings.xks())
             {
-                global::w.EtcFunction.rqk = (string)global::g.kk.awtl();
-                global::w.EtcFunction.rql = (string)global::g.kk.awtm();
+                global::w.EtcFunction.test_worker = (string)global::g.kk.awtl();
+                global::w.EtcFunction.test_model = (string)global::g.kk.awtm();
             }
 
             update_account_form();

@@ -24,7 +24,7 @@ namespace w
 		}
 
 		// Selects the field's text when it takes the focus.
-		internal static void a(object sender, EventArgs e)
+		internal static void SelectText(object sender, EventArgs e)
 		{
 			EvviZo.FunctionLibrary.SelectText(sender, e);
 		}
@@ -44,15 +44,15 @@ namespace w
 		}
 
 		// Where the caret of the focused text box is (in the box), before the focus moves on.
-		internal static System.Drawing.Point xes()
+		internal static System.Drawing.Point GetCaretPosition()
 		{
 			Form form = Form.ActiveForm;
 			TextBoxBase box = form == null ? null : form.ActiveControl as TextBoxBase;
 			return box == null ? System.Drawing.Point.Empty : box.GetPositionFromCharIndex(box.SelectionStart);
 		}
 
-		// Puts the caret of the box back at the place xes gave.
-		internal static void a(TextBoxBase box, System.Drawing.Point caret)
+		// Puts the caret of the box back at the place GetCaretPosition gave.
+		internal static void SetCaretPosition(TextBoxBase box, System.Drawing.Point caret)
 		{
 			box.SelectionStart = box.GetCharIndexFromPosition(caret);
 			box.SelectionLength = 0;

@@ -14,7 +14,7 @@ namespace w
 	static partial class EtcFunction
 	{
 		// Control that takes the focus after a date was picked (see ShowCalender).
-		private static Control rnx;
+		private static Control ctrl_after_calendar;
 
 		[DllImport("kernel32.dll", EntryPoint = "GetShortPathNameA", CharSet = CharSet.Ansi)]
 		private static extern int GetShortPathName([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpszLongPath, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpszShortPath, ref int cchBuffer);
@@ -22,11 +22,11 @@ namespace w
 		static void frm_calendar_FormClosed(object sender, FormClosedEventArgs e)
 		{
 			// After a pick the focus moves on to the control given to ShowCalender.
-			if (rnr != null && rnr.is_select && rnx != null)
+			if (_frm_calendar != null && _frm_calendar.is_select && ctrl_after_calendar != null)
 			{
-				rnx.Focus();
+				ctrl_after_calendar.Focus();
 			}
-			rnx = null;
+			ctrl_after_calendar = null;
 		}
 
 		// The bodies behind the wrappers of EtcFunction.cs (which calls them as Impl). Those that
@@ -43,7 +43,7 @@ namespace w
 			/// </summary>
 			internal static void ShowCalender(TextBox tbx, Form parent, Control ctrl)
 			{
-				rnx = ctrl;
+				ctrl_after_calendar = ctrl;
 				Point position = tbx.PointToScreen(new Point(0, tbx.Height));
 				frm_calendar = new EvviZo.FormCalendar(position, ref tbx);
 				frm_calendar.Show(parent);
@@ -51,7 +51,7 @@ namespace w
 
 			internal static void ShowCalenderWithAge(TextBox tbx, Form parent)
 			{
-				rnx = null;
+				ctrl_after_calendar = null;
 				Point position = tbx.PointToScreen(new Point(0, tbx.Height));
 				frm_calendar = new EvviZo.FormCalendar(position, ref tbx, DateTime.Today, true);
 				frm_calendar.Show(parent);
@@ -397,9 +397,9 @@ namespace w
 			/// </summary>
 			internal static void SetAnimation(Form frm, int msec)
 			{
-				rnu = frm;
-				rnw = frm.Height;
-				rnv = Math.Max(rnw / 10, 1);
+				frm_animation = frm;
+				animation_height = frm.Height;
+				animation_step = Math.Max(animation_height / 10, 1);
 				frm.Size = new Size(frm.Width, 0);
 				Timer timer = new Timer();
 				timer.Interval = Math.Max(msec, 1);
@@ -412,11 +412,11 @@ namespace w
 			/// </summary>
 			internal static void SetAnimationBottomUp(Form frm, int msec)
 			{
-				rnu = frm;
-				rnw = frm.Height;
-				rnv = Math.Max(rnw / 10, 1);
-				rny = frm.Location;
-				frm.Location = new Point(frm.Left, frm.Top + rnw);
+				frm_animation = frm;
+				animation_height = frm.Height;
+				animation_step = Math.Max(animation_height / 10, 1);
+				animation_location = frm.Location;
+				frm.Location = new Point(frm.Left, frm.Top + animation_height);
 				frm.Size = new Size(frm.Width, 0);
 				Timer timer = new Timer();
 				timer.Interval = Math.Max(msec, 1);

@@ -24,12 +24,12 @@ namespace w
 			return ә.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
-		// The CR link (ClinicSettings.xis) for every karte added at once, as FormCustInfo sends one (xfb).
-		internal static void a(List<string> karte_nos)
+		// The CR link (ClinicSettings.xis) for every karte added at once, as FormCustInfo sends one (OutputSugodaseCR).
+		internal static void OutputSugodaseCR(List<string> karte_nos)
 		{
 			foreach (string karte_no in karte_nos)
 			{
-				xfb(karte_no);
+				OutputSugodaseCR(karte_no);
 			}
 		}
 
@@ -125,10 +125,10 @@ namespace w
 			}
 		}
 
-		// Starts the reminder tool (its path is rqi).
-		internal static void rqx()
+		// Starts the reminder tool (its path is helper_app_path).
+		internal static void StartHelperApp()
 		{
-			System.Diagnostics.Process.Start(rqi);
+			System.Diagnostics.Process.Start(helper_app_path);
 		}
 	}
 }

@@ -261,14 +261,14 @@ namespace w
 			internal static void LoadSysTable()
 			{
 				// A new empty table is assigned before the fill. A failed query therefore leaves
-				// rnz empty but not null, and IsSysFlagZero will not reload it.
-				EtcFunction.rnz = new DataTable();
+				// sys_table empty but not null, and IsSysFlagZero will not reload it.
+				EtcFunction.sys_table = new DataTable();
 				try
 				{
 					SqlDataAdapter adapter = new SqlDataAdapter(string.Concat((string)kk.ypv(), ac.w9, (string)kk.yqa()), ac.ConnectionString1);
 					try
 					{
-						adapter.Fill(EtcFunction.rnz);
+						adapter.Fill(EtcFunction.sys_table);
 					}
 					finally
 					{
@@ -295,14 +295,14 @@ namespace w
 			internal static bool IsSysFlagZero()
 			{
 				// Loads only on first use. A null check cannot detect a table that loaded empty.
-				if (EtcFunction.rnz == null)
+				if (EtcFunction.sys_table == null)
 				{
 					LoadSysTable();
 				}
 				bool isZero = true;
 				try
 				{
-					isZero = (Conversions.ToInteger(EtcFunction.rnz.Rows[0][(string)kk.abkp()]) == 0);
+					isZero = (Conversions.ToInteger(EtcFunction.sys_table.Rows[0][(string)kk.abkp()]) == 0);
 				}
 				catch (Exception ex)
 				{
@@ -350,13 +350,13 @@ namespace w
 				{
 					command = string.Empty;
 				}
-				else if (xfk(extension + (string)kk.abjr()))
+				else if (ClassesRootKeyExists(extension + (string)kk.abjr()))
 				{
 					command = GetClassesRootCommand(extension, verb);
 				}
 				else
 				{
-					string progId = b(extension);
+					string progId = GetProgId(extension);
 					if (progId.Length == 0)
 					{
 						command = string.Empty;
@@ -494,10 +494,10 @@ namespace w
 					// Locale 1041 is Japanese. The conversion makes half-width katakana before q
 					// post-processes the result.
 					narrowLast = Strings.StrConv(lastNameKana, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
-					narrowLast = q(narrowLast);
+					narrowLast = NarrowKanaMarks(narrowLast);
 					string narrowFirst = "";
 					narrowFirst = Strings.StrConv(firstNameKana, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
-					narrowFirst = q(narrowFirst);
+					narrowFirst = NarrowKanaMarks(narrowFirst);
 					string displayName = narrowLast + (string)kk.xtr() + narrowFirst;
 					content.Append((string)kk.abiq());
 					content.Append((string)kk.abir());
@@ -506,7 +506,7 @@ namespace w
 					content.Append((string)kk.abiu());
 					content.Append((string)kk.abiv() + patientId + (string)kk.abiw());
 					content.Append((string)kk.abix() + displayName + (string)kk.abiy());
-					content.Append((string)kk.abiz() + x(lastName, firstName) + (string)kk.abja());
+					content.Append((string)kk.abiz() + JoinName(lastName, firstName) + (string)kk.abja());
 					content.Append((string)kk.abjb() + detail + (string)kk.abjc());
 					content.Append((string)kk.abjd() + note + (string)kk.abje());
 					content.Append((string)kk.abjf());
@@ -785,10 +785,10 @@ namespace w
 			{
 				string narrowLast = "";
 				narrowLast = Strings.StrConv(lastName, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
-				narrowLast = q(narrowLast);
+				narrowLast = NarrowKanaMarks(narrowLast);
 				string narrowFirst = "";
 				narrowFirst = Strings.StrConv(firstName, VbStrConv.Narrow | VbStrConv.Katakana, 1041);
-				narrowFirst = q(narrowFirst);
+				narrowFirst = NarrowKanaMarks(narrowFirst);
 				string text = narrowLast + (string)kk.xtr() + narrowFirst;
 				if (text.Length < 24)
 				{

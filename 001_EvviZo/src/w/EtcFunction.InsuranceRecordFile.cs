@@ -32,7 +32,7 @@ namespace w
         /// <param name="PrPetID">ペット識別番号</param>
         /// <param name="PrHokenMode">保険申請種別</param>
         /// <returns>処理結果</returns>
-		internal static bool a(int PrPetID, int PrHokenMode)
+		internal static bool CreateRecordInfoFile(int PrPetID, int PrHokenMode)
 		{
 			bool result = false;
 
@@ -84,83 +84,83 @@ namespace w
 			}
 			try
 			{
-                // Settings are parsed into static fields that xik and a(DataRow, int) read later.
+                // Settings are parsed into static fields that BuildRecordHeader and BuildRecordLine read later.
                 // If parsing throws, the warning below is shown and the method carries on with
                 // whatever fields were set before the failure or kept from an earlier call.
                 string fileSetting = ClinicSettings.E((String)global::g.kk.aavg()).Trim();
-                // The output extension comes from this setting. The rpo flag is only ever set to
+                // The output extension comes from this setting. The record_quote_values flag is only ever set to
                 // true here and is never reset to false in this method.
                 if (fileSetting.StartsWith((String)global::g.kk.aavh()))
 				{
-					rpn = (String)global::g.kk.aapn();
+					record_file_extension = (String)global::g.kk.aapn();
                     if (fileSetting.Contains((String)global::g.kk.zae()) &&
 						Microsoft.VisualBasic.CompilerServices.Operators.CompareString(
                             Strings.Split(fileSetting, (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary)[1].Trim(), (String)global::g.kk.zaf(), false
                         ) == 0)
 					{
-						rpo = true;
+						record_quote_values = true;
 					}
 				}
 				else
 				{
-					rpn = (String)global::g.kk.aanz();
+					record_file_extension = (String)global::g.kk.aanz();
 				}
-                rpp = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(
+                record_with_header = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(
                     ClinicSettings.E((String)global::g.kk.aavi()), (String)global::g.kk.zaf(), false
                 ) == 0;
-                // rpq must hold at least 9 entries and rpr at least 8, because they are indexed up
-                // to rpq[8] and rpr[7] here and in xik. A shorter list throws
+                // record_owner_items must hold at least 9 entries and record_pet_items at least 8, because they are indexed up
+                // to record_owner_items[8] and record_pet_items[7] here and in BuildRecordHeader. A shorter list throws
                 // IndexOutOfRangeException, which the catch below reports.
-                rpq = Strings.Split(ClinicSettings.E((String)global::g.kk.aavj()), (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
-				rpr = Strings.Split(ClinicSettings.E((String)global::g.kk.aavk()), (String)global::g.kk.zae(), -1, 
+                record_owner_items = Strings.Split(ClinicSettings.E((String)global::g.kk.aavj()), (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
+				record_pet_items = Strings.Split(ClinicSettings.E((String)global::g.kk.aavk()), (String)global::g.kk.zae(), -1, 
                     Microsoft.VisualBasic.CompareMethod.Binary);
-				// The kana style maps to rps as 0, 1 or 2. Any value that matches no option falls
+				// The kana style maps to record_kana_style as 0, 1 or 2. Any value that matches no option falls
 				// back to 0, the same as the first option.
 				string kanaSetting = ClinicSettings.E((String)global::g.kk.aavl());
 				if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(kanaSetting, (String)global::g.kk.ylh(), 
                     false) == 0)
 				{
-					rps = 0;
+					record_kana_style = 0;
 				}
 				else
 				{
 				    if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(kanaSetting, (String)global::g.kk.zaf(), 
                         false) == 0)
 					{
-						rps = 1;
+						record_kana_style = 1;
 					}
 					else
 					{
 						if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(kanaSetting, (String)global::g.kk.zag(), 
                             false) == 0)
 						{
-							rps = 2;
+							record_kana_style = 2;
 						}
 						else
 						{
-							rps = 0;
+							record_kana_style = 0;
 						}
 					}
 				}
-                rpt = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(ClinicSettings.E((String)global::g.kk.aavm()), (String)global::g.kk.zaf(), 
+                record_with_claim_kind = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(ClinicSettings.E((String)global::g.kk.aavm()), (String)global::g.kk.zaf(), 
                     false) == 0;
-				// rpq[0], rpq[8], rpr[5] and rpr[6] hold a flag followed by an option, separated
+				// record_owner_items[0], record_owner_items[8], record_pet_items[5] and record_pet_items[6] hold a flag followed by an option, separated
 				// by xpw, and the option is read from index 1. If an entry has no xpw part, the
 				// lookup throws and ends parsing.
-				rpu = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Strings.Split(rpq[0], 
+				record_owner_code_as_number = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Strings.Split(record_owner_items[0], 
                     (String)global::g.kk.xpw(), -1, Microsoft.VisualBasic.CompareMethod.Binary)[1].Trim(), 
                     (String)global::g.kk.zaf(), false) == 0);
 				// The option must be numeric, or Conversions.ToInteger throws. Address extras are
 				// written only when the value is exactly 1.
-				rpv = Conversions.ToInteger(Strings.Split(rpq[8], (String)global::g.kk.xpw(), -1, 
+				record_address_option = Conversions.ToInteger(Strings.Split(record_owner_items[8], (String)global::g.kk.xpw(), -1, 
                     Microsoft.VisualBasic.CompareMethod.Binary)[1]);
-				string[] birthDateSetting = Strings.Split(rpr[0], (String)global::g.kk.xpw(), -1,
+				string[] birthDateSetting = Strings.Split(record_pet_items[0], (String)global::g.kk.xpw(), -1,
 					Microsoft.VisualBasic.CompareMethod.Binary);
-				// The birth date options are optional. With fewer than 2 parts, rpw and rpx are
+				// The birth date options are optional. With fewer than 2 parts, record_birth_date_as_numbers and record_birth_date_no_separator are
 				// not assigned and keep their values from the previous call.
 				if (birthDateSetting.Length >= 2)
 				{
-					rpw = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(birthDateSetting[1].Trim(),
+					record_birth_date_as_numbers = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(birthDateSetting[1].Trim(),
                         (String)global::g.kk.zaf(), false) == 0);
 					int removeSeparator;
 					// The separator-removal option counts only when a third part exists and
@@ -176,11 +176,11 @@ namespace w
 						{ removeSeparator = 0; }
 					}
 
-					rpx = (removeSeparator != 0);
+					record_birth_date_no_separator = (removeSeparator != 0);
 				}
-				rpy = Conversions.ToInteger(Strings.Split(rpr[5], (String)global::g.kk.xpw(), -1, 
+				record_sex_text_style = Conversions.ToInteger(Strings.Split(record_pet_items[5], (String)global::g.kk.xpw(), -1, 
                     Microsoft.VisualBasic.CompareMethod.Binary)[1]);
-                rpz = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Strings.Split(rpr[6], 
+                record_weight_converted = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Strings.Split(record_pet_items[6], 
                     (String)global::g.kk.xpw(), -1, Microsoft.VisualBasic.CompareMethod.Binary)[1], 
                     (String)global::g.kk.zaf(), false) == 0);
 			}
@@ -221,17 +221,17 @@ namespace w
                     }
 				}
 				StringBuilder record = new StringBuilder();
-				// When rpp is on, a column-name line written by xik comes first, followed by the
+				// When record_with_header is on, a column-name line written by BuildRecordHeader comes first, followed by the
 				// ypq separator and then the data line.
-				if (rpp)
+				if (record_with_header)
 				{
-					record.Append(xik());
+					record.Append(BuildRecordHeader());
 					record.Append((String)global::g.kk.ypq());
 				}
-				record.Append(a(petTable.Rows[0], PrHokenMode));
+				record.Append(BuildRecordLine(petTable.Rows[0], PrHokenMode));
                 //レコード情報保存新規ファイル名の作成
                 string fileName = OpPath + (String)global::g.kk.aavr() + 
-					DateAndTime.Now.ToString((String)global::g.kk.aavs()) + rpn;
+					DateAndTime.Now.ToString((String)global::g.kk.aavs()) + record_file_extension;
                 // The append argument is false, so an existing file with the same name is
                 // overwritten.
                 System.IO.StreamWriter writer = new System.IO.StreamWriter(fileName, false, Encoding.GetEncoding((String)global::g.kk.zzp()));
@@ -292,86 +292,86 @@ namespace w
         /// レコード情報(項目の説明部分)の制作処理
         /// </summary>
         /// <returns>項目の説明部分の文書文字列</returns>
-        private static string xik()
+        private static string BuildRecordHeader()
 		{
-			// The header must test the same flags in the same order as a(DataRow, int), or column
-			// names will not line up with values. The rpm separator goes before every field except
+			// The header must test the same flags in the same order as BuildRecordLine, or column
+			// names will not line up with values. The RecordSeparator separator goes before every field except
 			// the first.
 			StringBuilder header = new StringBuilder();
 
             	// Entries that carry an option after xpw use StartsWith. Plain entries must match
             	// zaf exactly.
-            	if (rpq[0].StartsWith((String)global::g.kk.zaf()))
+            	if (record_owner_items[0].StartsWith((String)global::g.kk.zaf()))
 			{
-				header.Append(z((String)global::g.kk.aauo()));
+				header.Append(FormatRecordField((String)global::g.kk.aauo()));
 			}
-			if (Operators.CompareString(rpq[1], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[1], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aaup()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aaup()));
 			}
-			if (Operators.CompareString(rpq[2], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[2], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aauq()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aauq()));
 			}
-			if (Operators.CompareString(rpq[3], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[3], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aaur()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aaur()));
 			}
-			if (Operators.CompareString(rpq[4], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[4], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aaus()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aaus()));
 			}
-			if (Operators.CompareString(rpq[5], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[5], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aaut()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aaut()));
 			}
-			if (Operators.CompareString(rpq[6], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[6], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aauu()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aauu()));
 			}
-			if (Operators.CompareString(rpq[7], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[7], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aauv()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aauv()));
 			}
-			if (rpq[8].StartsWith((String)global::g.kk.zaf()))
+			if (record_owner_items[8].StartsWith((String)global::g.kk.zaf()))
 			{
-                header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aauw()));
+                header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aauw()));
 			}
-			if (rpr[0].StartsWith((String)global::g.kk.zaf()))
+			if (record_pet_items[0].StartsWith((String)global::g.kk.zaf()))
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.yiw()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.yiw()));
 			}
-			if (Operators.CompareString(rpr[1], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[1], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aaux()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aaux()));
 			}
-			if (Operators.CompareString(rpr[2], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[2], (String)global::g.kk.zaf(), false) == 0)
 			{
-                header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.yjw()));
+                header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.yjw()));
 			}
-			if (Operators.CompareString(rpr[3], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[3], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aauy()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aauy()));
 			}
-			if (Operators.CompareString(rpr[4], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[4], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.ymj()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.ymj()));
 			}
-			if (rpr[5].StartsWith((String)global::g.kk.zaf()))
+			if (record_pet_items[5].StartsWith((String)global::g.kk.zaf()))
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.yml()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.yml()));
 			}
-			if (rpr[6].StartsWith((String)global::g.kk.zaf()))
+			if (record_pet_items[6].StartsWith((String)global::g.kk.zaf()))
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.ymp()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.ymp()));
 			}
-			if (Operators.CompareString(rpr[7], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[7], (String)global::g.kk.zaf(), false) == 0)
 			{
-				header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aauz()));
+				header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aauz()));
 			}
-			if (rpt)
+			if (record_with_claim_kind)
 			{
-                header.Append(((header.Length <= 0) ? "" : rpm) + z((String)global::g.kk.aava()));
+                header.Append(((header.Length <= 0) ? "" : RecordSeparator) + FormatRecordField((String)global::g.kk.aava()));
 			}
 			return header.ToString();
 		}
@@ -382,7 +382,7 @@ namespace w
         /// <param name="Pr_rowData">出力元データ行</param>
         /// <param name="PrHokenMode">保険申請種別</param>
         /// <returns>レコード情報の文書文字列</returns>
-        private static string a(DataRow Pr_rowData, int PrHokenMode)
+        private static string BuildRecordLine(DataRow Pr_rowData, int PrHokenMode)
 		{
 			// The owner code and sex columns are read without a DBNull check. Every other text
 			// column turns DBNull into an empty string.
@@ -411,50 +411,50 @@ namespace w
             string prefectureCity = prefecture + city;
             string addressRest = (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(Pr_rowData[(String)global::g.kk.aauk()]))) ? 
                 Conversions.ToString(Pr_rowData[(String)global::g.kk.aauk()]) : "";
-			if (rpq[0].StartsWith((String)global::g.kk.zaf()))
+			if (record_owner_items[0].StartsWith((String)global::g.kk.zaf()))
 			{
-                if (rpu)
+                if (record_owner_code_as_number)
 				{
 					// The conversion to an integer drops leading zeros, for example "000123"
 					// becomes "123". A code that is not numeric throws.
 					ownerCode = Conversions.ToString(Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(ownerCode));
 				}
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(ownerCode));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(ownerCode));
 			}
-			if (Operators.CompareString(rpq[1], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[1], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(lastName));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(lastName));
 			}
-			if (Operators.CompareString(rpq[2], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[2], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(H(lastNameKana)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(ConvertKana(lastNameKana)));
 			}
-			if (Operators.CompareString(rpq[3], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[3], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(firstName));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(firstName));
 			}
-			if (Operators.CompareString(rpq[4], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[4], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(H(firstNameKana)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(ConvertKana(firstNameKana)));
 			}
-			if (Operators.CompareString(rpq[5], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[5], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(fullName));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(fullName));
 			}
-			if (Operators.CompareString(rpq[6], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[6], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(H(fullNameKana)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(ConvertKana(fullNameKana)));
 			}
-			if (Operators.CompareString(rpq[7], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_owner_items[7], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(prefectureCity));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(prefectureCity));
 			}
-			if (rpq[8].StartsWith((String)global::g.kk.zaf()))
+			if (record_owner_items[8].StartsWith((String)global::g.kk.zaf()))
 			{
 				// With option 1, three extra address columns are added, each after xpw, even when
 				// they are empty. For example, "A" with three empty extras becomes "A" followed by
 				// three xpw separators.
-				if (rpv == 1)
+				if (record_address_option == 1)
 				{
 					string addressExtra1;
 					if (!Information.IsDBNull(RuntimeHelpers.GetObjectValue(Pr_rowData[(String)global::g.kk.aaul()])))
@@ -486,7 +486,7 @@ namespace w
 					addressRest = addressRest + (string)global::g.kk.xpw() + addressExtra1 + (string)global::g.kk.xpw() + addressExtra2 
                         + (string)global::g.kk.xpw() + addressExtra3;
 				}
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(addressRest));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(addressRest));
 			}
 
             // The birth date must contain the yif separator, because index 1 of the split is taken
@@ -505,12 +505,12 @@ namespace w
                 Conversions.ToString(Pr_rowData[(String)global::g.kk.yld()]) : "";
 			int weightFlag = Conversions.ToInteger(Pr_rowData[(String)global::g.kk.yle()]);
 
-			if (rpr[0].StartsWith((String)global::g.kk.zaf()))
+			if (record_pet_items[0].StartsWith((String)global::g.kk.zaf()))
 			{
-				// The rpw option keeps only the first two parts as integers, which drops leading
+				// The record_birth_date_as_numbers option keeps only the first two parts as integers, which drops leading
 				// zeros and anything after the second part. For example, "2015", "04" and "07"
 				// become "2015", then yif, then "4".
-				if (rpw)
+				if (record_birth_date_as_numbers)
 				{
                     string[] birthDateParts = Strings.Split(birthDate, (String)global::g.kk.yif(), -1, 
                         Microsoft.VisualBasic.CompareMethod.Binary);
@@ -520,54 +520,54 @@ namespace w
 				}
                 else
 				{
-					// The separator is removed only when rpw is off, because the two options do
+					// The separator is removed only when record_birth_date_as_numbers is off, because the two options do
 					// not combine.
-					if (rpx)
+					if (record_birth_date_no_separator)
 					{
 						birthDate = birthDate.Replace((String)global::g.kk.yif(), "");
 					}
 				}
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(birthDate));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(birthDate));
 			}
-			if (Operators.CompareString(rpr[1], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[1], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(birthDatePart));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(birthDatePart));
 			}
-			if (Operators.CompareString(rpr[2], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[2], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(pedigreeNo));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(pedigreeNo));
 			}
-			if (Operators.CompareString(rpr[3], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[3], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(H(breed)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(ConvertKana(breed)));
 			}
-			if (Operators.CompareString(rpr[4], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[4], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(coatColor));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(coatColor));
 			}
-			if (rpr[5].StartsWith((String)global::g.kk.zaf()))
+			if (record_pet_items[5].StartsWith((String)global::g.kk.zaf()))
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(xgc(sex)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(GetRecordSexText(sex)));
 			}
-			// Weight is passed through r only when rpz is on. Otherwise the stored text is written
+			// Weight is passed through FormatRecordWeight only when record_weight_converted is on. Otherwise the stored text is written
 			// as it is.
-			if (rpr[6].StartsWith((String)global::g.kk.zaf()))
+			if (record_pet_items[6].StartsWith((String)global::g.kk.zaf()))
 			{
-				if (rpz)
+				if (record_weight_converted)
 				{
-					weight = r(weight);
+					weight = FormatRecordWeight(weight);
 				}
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(weight));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(weight));
 			}
-			if (Operators.CompareString(rpr[7], (String)global::g.kk.zaf(), false) == 0)
+			if (Operators.CompareString(record_pet_items[7], (String)global::g.kk.zaf(), false) == 0)
 			{
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(Conversions.ToString(weightFlag)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(Conversions.ToString(weightFlag)));
 			}
-			// This last field matches the final header column written when rpt is on.
-			if (rpt)
+			// This last field matches the final header column written when record_with_claim_kind is on.
+			if (record_with_claim_kind)
 			{
                 //保険申請種別
-				record.Append(((record.Length <= 0) ? "" : rpm) + z(Conversions.ToString(PrHokenMode)));
+				record.Append(((record.Length <= 0) ? "" : RecordSeparator) + FormatRecordField(Conversions.ToString(PrHokenMode)));
 			}
 			return record.ToString();
 		}
@@ -577,11 +577,11 @@ namespace w
         /// </summary>
         /// <param name="PrKatakanaString">変換対象文字列</param>
         /// <returns>変換後の文字列</returns>
-        private static string H(string PrKatakanaString)
+        private static string ConvertKana(string PrKatakanaString)
 		{
-			// rps selects the kana style. Values outside 0 to 2 return the input unchanged.
+			// record_kana_style selects the kana style. Values outside 0 to 2 return the input unchanged.
 			string converted = "";
-			switch (rps)
+			switch (record_kana_style)
 			{
 			case 0:
 				// LCID 0x411 is Japanese. StrConv accepts the Hiragana and Katakana flags only

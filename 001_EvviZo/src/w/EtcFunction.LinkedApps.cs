@@ -19,8 +19,8 @@ namespace w
     internal partial class EtcFunction
     {
         /// <summary>
-        /// Picks a caption by index 1–4 and by EtcFunction.rpy 0–2. Any other combination, including index 2
-        /// with rpy 2, returns "".
+        /// Picks a caption by index 1–4 and by EtcFunction.record_sex_text_style 0–2. Any other combination, including index 2
+        /// with record_sex_text_style 2, returns "".
         /// </summary>
         static private string GetCaption(int index)
         {
@@ -28,7 +28,7 @@ namespace w
             switch (index)
             {
                 case 1:
-                    switch (EtcFunction.rpy)
+                    switch (EtcFunction.record_sex_text_style)
                     {
                         case 0:
                             caption = (string)kk.ylh();
@@ -42,7 +42,7 @@ namespace w
                     }
                     break;
                 case 2:
-                    switch (EtcFunction.rpy)
+                    switch (EtcFunction.record_sex_text_style)
                     {
                         case 0:
                             caption = (string)kk.zaf();
@@ -55,7 +55,7 @@ namespace w
                     }
                     break;
                 case 3:
-                    switch (EtcFunction.rpy)
+                    switch (EtcFunction.record_sex_text_style)
                     {
                         case 0:
                             caption = (string)kk.zag();
@@ -69,7 +69,7 @@ namespace w
                     }
                     break;
                 case 4:
-                    switch (EtcFunction.rpy)
+                    switch (EtcFunction.record_sex_text_style)
                     {
                         case 0:
                             caption = (string)kk.yzq();
@@ -116,13 +116,13 @@ namespace w
         }
 
         /// <summary>
-        /// Replaces one text with another and, when rpo is set, wraps the result in the quote text.
+        /// Replaces one text with another and, when record_quote_values is set, wraps the result in the quote text.
         /// </summary>
         private static string QuoteValue(string value)
         {
             string text = "";
             text = value.Replace((string)kk.zae(), (string)kk.aaue());
-            if (rpo)
+            if (record_quote_values)
             {
                 text = ((string)kk.xua()) + text + ((string)kk.xua());
             }
@@ -154,12 +154,12 @@ namespace w
             int num;
             try
             {
-                if (File.Exists(rqd))
+                if (File.Exists(pet_link_in_file))
                 {
                     // -1 is the "no valid pet" marker. It stays -1 when the file content is not
                     // numeric, and it is reset to -1 when the count query returns 0.
                     num = -1;
-                    StreamReader reader = new StreamReader(rqd, Encoding.GetEncoding((string)kk.zzp()));
+                    StreamReader reader = new StreamReader(pet_link_in_file, Encoding.GetEncoding((string)kk.zzp()));
                     try
                     {
                         string s = reader.ReadToEnd().Trim();
@@ -222,7 +222,7 @@ namespace w
 
         /// <summary>
         /// Starts the viewer with the pet number as a quoted argument, only when the executable at
-        /// rqb exists. If a process named after rqa is already running, it is brought to the front
+        /// linked_app_path exists. If a process named after linked_app_name is already running, it is brought to the front
         /// instead, and the number is not passed.
         /// </summary>
         internal static void StartLinkedApp(int petNo)
@@ -230,16 +230,16 @@ namespace w
             try
             {
                 string str2;
-                if (File.Exists(rqb))
+                if (File.Exists(linked_app_path))
                 {
-                    str2 = Path.GetFileNameWithoutExtension(rqa);
-                    // The process lookup uses the name from rqa while the launch uses the path in
-                    // rqb. Both must refer to the same program, or a second copy will start.
+                    str2 = Path.GetFileNameWithoutExtension(linked_app_name);
+                    // The process lookup uses the name from linked_app_name while the launch uses the path in
+                    // linked_app_path. Both must refer to the same program, or a second copy will start.
                     Process[] processesByName = Process.GetProcessesByName(str2);
                     if (processesByName.Length == 0)
                     {
                         Process process = new Process();
-                        process.StartInfo.FileName = rqb;
+                        process.StartInfo.FileName = linked_app_path;
                         process.StartInfo.Arguments = ((string)kk.xua()) + Conversions.ToString(petNo) + ((string)kk.xua());
                         process.Start();
                         // WaitForInputIdle blocks until the new process is ready for input. Close
@@ -253,7 +253,7 @@ namespace w
                         // reach the outer error message.
                         try
                         {
-                            a(processesByName[0].MainWindowHandle, true);
+                            SwitchToThisWindow(processesByName[0].MainWindowHandle, true);
                             Interaction.AppActivate(processesByName[0].Id);
                         }
                         catch (Exception exception)
@@ -285,7 +285,7 @@ namespace w
             {
                 if (xet() == ac.ProductType.Enterprise)
                 {
-                    string path = Application.StartupPath+ ((string)kk.xpx()) + rqc;
+                    string path = Application.StartupPath+ ((string)kk.xpx()) + pet_link_out_file;
                     StreamWriter writer = new StreamWriter(path, false, Encoding.GetEncoding((string)kk.zzp()));
                     try
                     {
@@ -314,7 +314,7 @@ namespace w
         /// </summary>
         internal static void CloseLinkedApp()
         {
-            string str = Path.GetFileNameWithoutExtension(rqa);
+            string str = Path.GetFileNameWithoutExtension(linked_app_name);
             Process[] processesByName = Process.GetProcessesByName(str);
             if (processesByName.Length > 0)
             {
@@ -353,7 +353,7 @@ namespace w
                             connection.Dispose();
                         }
                     }
-                    string path = Application.StartupPath+ ((string)kk.xpx())+  rqc;
+                    string path = Application.StartupPath+ ((string)kk.xpx())+  pet_link_out_file;
                     StreamWriter writer = new StreamWriter(path, false, Encoding.GetEncoding((string)kk.zzp()));
                     try
                     {

@@ -19,18 +19,18 @@ namespace w
         /// テキストファイルにログ出力
         /// </summary>
         /// <param name="f">出力する文字列</param>
-        internal static void xii(string f)
+        internal static void WriteTextLog(string f)
         {
             // File logging is switched on only when the log file already exists. This method never
             // creates the file.
-            if (!File.Exists(rqp))
+            if (!File.Exists(text_log_file))
             {
                 return;
             }
 
             try
             {
-                using (StreamWriter writer = new StreamWriter(rqp, true))
+                using (StreamWriter writer = new StreamWriter(text_log_file, true))
                 {
                     writer.WriteLine(f);
                 }
@@ -47,7 +47,7 @@ namespace w
         /// 日付別のログファイルに出力
         /// </summary>
         /// <param name="f">出力する文字列</param>
-        internal static void xil(string f)
+        internal static void WriteDailyLog(string f)
         {
             try
             {
@@ -416,14 +416,14 @@ namespace w
             /// <param name="f"></param>
             internal static void υ(Control f)
             {
-                rnn = new PictureBox();
-                rnn.Visible = false;
-                rnn.Size = new Size(f.Width, f.Height);
+                pic_cover = new PictureBox();
+                pic_cover.Visible = false;
+                pic_cover.Size = new Size(f.Width, f.Height);
 
                 // クリップボードの情報を一旦削除
                 Clipboard.SetDataObject(new DataObject());
 
-                Bitmap bmp = new Bitmap(rnn.Width, rnn.Height);
+                Bitmap bmp = new Bitmap(pic_cover.Width, pic_cover.Height);
                 Graphics gra = Graphics.FromImage(bmp);
 
                 f.Focus();
@@ -455,7 +455,7 @@ namespace w
                         ia.SetColorMatrix(matrix);
 
                         // コントロール表示座標
-                        Point p = EtcFunction.a(f);
+                        Point p = EtcFunction.GetClientLocation(f);
 
                         // 貼り付け元イメージ矩形
                         Rectangle src = new Rectangle(p.X, p.Y, f.Width, f.Height);
@@ -465,8 +465,8 @@ namespace w
 
                         gra.DrawImage(img, dist, src.X, src.Y, src.Width, src.Height, GraphicsUnit.Pixel, ia);
 
-                        rnn.Image = bmp;
-                        rnn.Visible = true;
+                        pic_cover.Image = bmp;
+                        pic_cover.Visible = true;
                         // The screenshot is removed from the clipboard again so it does not stay
                         // behind for the user.
                         Clipboard.SetDataObject(new DataObject());
@@ -477,19 +477,19 @@ namespace w
 
                 // The overlay is added as a child of the control and brought to the front, so it
                 // covers the control until bbtp disposes it.
-                f.Controls.Add(rnn);
-                rnn.BringToFront();
+                f.Controls.Add(pic_cover);
+                pic_cover.BringToFront();
             }
             /// <summary>
             /// 重ねた画像を破棄する
             /// </summary>
             internal static void bbtp()
             {
-                if (rnn != null)
+                if (pic_cover != null)
                 {
-                    // rnn is cleared after disposal, so repeated calls do nothing.
-                    rnn.Dispose();
-                    rnn = null;
+                    // pic_cover is cleared after disposal, so repeated calls do nothing.
+                    pic_cover.Dispose();
+                    pic_cover = null;
                 }
             }
 
@@ -1364,7 +1364,7 @@ namespace w
                 TextBox t = (TextBox)f;
                 // The displayed text is saved, so bbvj can restore it when the edited value is not
                 // numeric.
-                rno = t.Text;
+                text_amount_on_enter = t.Text;
                 t.Text = Conversions.ToString(CastNumericFromCurrencyStr(t.Text));
                 t.SelectAll();
             }
@@ -1393,7 +1393,7 @@ namespace w
 
                 // Non-numeric input shows a warning and returns to the text saved on enter.
                 MessageBox.Show(t.Text + (string)kk.aboo(), (string)kk.zct(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                t.Text = rno;
+                t.Text = text_amount_on_enter;
             }
             /// <summary>
             /// フォーカス時にテキストを全選択させて入力を簡単にする
@@ -1415,7 +1415,7 @@ namespace w
             internal static EvviZo.FormNotice bbtq()
             {
                 // Returns the stored notice screen, or null if none has been set.
-                EvviZo.FormNotice FormNotice = rnp;
+                EvviZo.FormNotice FormNotice = frm_notice_print;
                 return FormNotice;
             }
             /// <summary>
@@ -1423,7 +1423,7 @@ namespace w
             /// </summary>
             internal static void υ(EvviZo.FormNotice f)
             {
-                rnp = f;
+                frm_notice_print = f;
             }
             /// <summary>
             /// 通知書印刷画面を表示する

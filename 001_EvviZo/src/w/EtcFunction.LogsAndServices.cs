@@ -75,10 +75,10 @@ namespace w
                                         ((IDisposable)streamReader).Dispose();
                                     }
                                 }
-                                // rqj is the required field count per row. A file with any row of
+                                // log_field_count is the required field count per row. A file with any row of
                                 // another width gives an empty list, and its rows are skipped,
                                 // though the file is still moved to the archive below.
-                                List<string[]> list3 = ReadCsvFile(text3, rqj, Encoding.GetEncoding("EUC-KR"), false);
+                                List<string[]> list3 = ReadCsvFile(text3, log_field_count, Encoding.GetEncoding("EUC-KR"), false);
                                 int num2 = 0;
                                 int num3 = checked(list3.Count - 1);
                                 for (int i = num2; i <= num3; i = checked(i + 1))
@@ -192,7 +192,7 @@ namespace w
                 // The call fills enumarated with the entry count and arrayOfStruct with the start
                 // of a block of pointers. Nothing is added to the list when it reports failure, so
                 // the method then returns an empty array rather than null.
-                bool flag = a((string)null, 0, ref enumarated, ref arrayOfStruct);
+                bool flag = CredEnumerate((string)null, 0, ref enumarated, ref arrayOfStruct);
                 if (flag)
                 {
                     IntPtr intPtr = arrayOfStruct;
@@ -507,7 +507,7 @@ namespace w
             return list;
         }
         /// <summary>
-        /// Inserts one event row. The nonempty sWstr1 and sWstr2 are kept in rqk and rql, so an
+        /// Inserts one event row. The nonempty sWstr1 and sWstr2 are kept in test_worker and test_model, so an
         /// empty argument reuses the value left by an earlier call. Both are reset only after a
         /// successful insert.
         /// </summary>
@@ -523,12 +523,12 @@ namespace w
                 bool flag = Operators.CompareString(sWstr1, "", false) != 0;
                 if (flag)
                 {
-                    rqk = sWstr1;
+                    test_worker = sWstr1;
                 }
                 bool flag2 = Operators.CompareString(sWstr2, "", false) != 0;
                 if (flag2)
                 {
-                    rql = sWstr2;
+                    test_model = sWstr2;
                 }
                 StringBuilder stringBuilder = new StringBuilder();
                 stringBuilder.Append("INSERT INTO " + ac.ww);
@@ -570,8 +570,8 @@ namespace w
                     sqlCommand.Parameters.AddWithValue("@PC_NICKNAME", (object)pc_nickname ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@CMD_NM", (object)scmdName ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@TR_TIME", str);
-                    sqlCommand.Parameters.AddWithValue("@WKR", (object)rqk ?? DBNull.Value);
-                    sqlCommand.Parameters.AddWithValue("@MDL", (object)rql ?? DBNull.Value);
+                    sqlCommand.Parameters.AddWithValue("@WKR", (object)test_worker ?? DBNull.Value);
+                    sqlCommand.Parameters.AddWithValue("@MDL", (object)test_model ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@SPEC_ID", (object)sWstr3 ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@USR_NO", (object)sWstr4 ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@PATH_CODE", (object)sWstr5 ?? DBNull.Value);
@@ -584,10 +584,10 @@ namespace w
                         ((IDisposable)sqlConnection).Dispose();
                     }
                 }
-                // Reached only when the insert succeeded; after an exception the cached rqk and
-                // rql stay set for the next call.
-                rqk = "";
-                rql = "";
+                // Reached only when the insert succeeded; after an exception the cached test_worker and
+                // test_model stay set for the next call.
+                test_worker = "";
+                test_model = "";
             }
             catch (Exception ex3)
             {
@@ -839,25 +839,25 @@ namespace w
             return result;
         }
         /// <summary>
-        /// When the file rqm + ".txt" exists it is deleted, and a failed delete is recorded in rqn.
-        /// Returns whether rqn exists afterwards. When that file is absent, rqn is neither created
+        /// When the file warning_file + ".txt" exists it is deleted, and a failed delete is recorded in error_log_file.
+        /// Returns whether error_log_file exists afterwards. When that file is absent, error_log_file is neither created
         /// nor checked beyond its existence.
         /// </summary>
         internal static bool CheckLogFile()
         {
-            if (File.Exists(rqm + ".txt"))
+            if (File.Exists(warning_file + ".txt"))
             {
                 try
                 {
-                    File.Delete(rqm + ".txt");
+                    File.Delete(warning_file + ".txt");
                 }
                 catch (Exception ex3)
                 {
                     ProjectData.SetProjectError(ex3);
                     Exception ex = ex3;
                     // This writer is not in append mode, so it replaces the earlier contents of
-                    // rqn with the failure note.
-                    StreamWriter streamWriter = new StreamWriter(rqn);
+                    // error_log_file with the failure note.
+                    StreamWriter streamWriter = new StreamWriter(error_log_file);
                     try
                     {
                         streamWriter.WriteLine("");
@@ -876,10 +876,10 @@ namespace w
                     }
                     ProjectData.ClearProjectError();
                 }
-                // Creates an empty rqn so the later append writers have a file to open.
-                if (!File.Exists(rqn))
+                // Creates an empty error_log_file so the later append writers have a file to open.
+                if (!File.Exists(error_log_file))
                 {
-                    StreamWriter streamWriter2 = new StreamWriter(rqn);
+                    StreamWriter streamWriter2 = new StreamWriter(error_log_file);
                     try
                     {
                         streamWriter2.Close();
@@ -893,10 +893,10 @@ namespace w
                     }
                 }
             }
-            return File.Exists(rqn);
+            return File.Exists(error_log_file);
         }
         /// <summary>
-        /// Appends one time-stamped line to rqn. Nothing is written when CheckLogFile returns
+        /// Appends one time-stamped line to error_log_file. Nothing is written when CheckLogFile returns
         /// false.
         /// </summary>
         internal static void WriteErrorLog(string sWstr)
@@ -904,7 +904,7 @@ namespace w
             if (!CheckLogFile()) { }
             else
             {
-                StreamWriter streamWriter = new StreamWriter(rqn, true);
+                StreamWriter streamWriter = new StreamWriter(error_log_file, true);
                 try
                 {
                     DateTime now = DateAndTime.Now;

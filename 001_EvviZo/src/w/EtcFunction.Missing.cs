@@ -24,7 +24,7 @@ namespace w
 			throw new NotSupportedException("SyncOneCustomer");
 		}
 
-		internal static void xfb(string karte_no)
+		internal static void OutputSugodaseCR(string karte_no)
 		{
 			throw new NotSupportedException("xfb");
 		}
@@ -61,7 +61,7 @@ namespace w
 			throw new NotSupportedException("xim");
 		}
 
-		internal static string xid(int spec_id)
+		internal static string GetSpecSummaryText(int spec_id)
 		{
 			throw new NotSupportedException("xid");
 		}
@@ -72,17 +72,17 @@ namespace w
 		}
 
 		// The search, reception and reservation screens: links to outside programs (CR / lab / shop links).
-		internal static void xfr(string cust_no)
+		internal static void OutputLaboQualCR(string cust_no)
 		{
 			throw new NotSupportedException("xfr");
 		}
 
-		internal static void xgb(int customer_id)
+		internal static void OutputLaboQualCR(int customer_id)
 		{
 			throw new NotSupportedException("xgb");
 		}
 
-		internal static void rqu(int pet_id)
+		internal static void OutputPeppy(int pet_id)
 		{
 			throw new NotSupportedException("rqu");
 		}
@@ -125,7 +125,7 @@ namespace w
 
 		// A text box that loses the focus hides its caret (as modCaret.DestroyCaret does for the medical memo);
 		// another control has no caret to hide.
-		internal static void w(System.Windows.Forms.Control control)
+		internal static void HideCaretOnLeave(System.Windows.Forms.Control control)
 		{
 			System.Windows.Forms.TextBoxBase box = control as System.Windows.Forms.TextBoxBase;
 			if (box != null)
@@ -199,27 +199,27 @@ namespace w
 			throw new NotSupportedException("w.EtcFunction.btnResetColor");
 		}
 
-		// The insurance record export (a(petId, hokenMode)).
-		// xik ... (the separator written before every field but the first)
-		private static string rpm
+		// The insurance record export (CreateRecordInfoFile(petId, hokenMode)).
+		// BuildRecordHeader ... (the separator written before every field but the first)
+		private static string RecordSeparator
 		{
 			get { throw new NotSupportedException("w.EtcFunction.rpm"); }
 		}
 
-		// xik ... (the text of one field as written to the record)
-		private static string z(string value)
+		// BuildRecordHeader ... (the text of one field as written to the record)
+		private static string FormatRecordField(string value)
 		{
 			throw new NotSupportedException("w.EtcFunction.z(string)");
 		}
 
-		// a (the weight as written when rpz is on)
-		private static string r(string weight)
+		// BuildRecordLine (the weight as written when record_weight_converted is on)
+		private static string FormatRecordWeight(string weight)
 		{
 			throw new NotSupportedException("w.EtcFunction.r(string)");
 		}
 
 		// a (the text of the sex code)
-		private static string xgc(int sex)
+		private static string GetRecordSexText(int sex)
 		{
 			throw new NotSupportedException("w.EtcFunction.xgc");
 		}

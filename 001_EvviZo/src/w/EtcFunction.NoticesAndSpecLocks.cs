@@ -53,23 +53,23 @@ namespace w
                     return;
                 // A second call while a wait form is open is ignored, so there is never more than
                 // one. Null arguments show nothing.
-                if (rnq is null)
+                if (frm_wait is null)
                 {
-                    rnq = new ProgressForm(message, owner);
-                    rnq.Show();
+                    frm_wait = new ProgressForm(message, owner);
+                    frm_wait.Show();
                     // Update paints the form at once, because the caller is expected to block the
                     // UI thread with long work right after.
-                    rnq.Update();
+                    frm_wait.Update();
                 }
             }
 
             internal static void CloseWaitForm()
             {
-                if (rnq is not null)
+                if (frm_wait is not null)
                 {
-                    rnq.Close();
-                    rnq.Dispose();
-                    rnq = null;
+                    frm_wait.Close();
+                    frm_wait.Dispose();
+                    frm_wait = null;
                 }
             }
 
@@ -233,7 +233,7 @@ namespace w
                         f2.ShowDialog(global::EvviZo.My.MyProject.Forms.MDIParentStart);
                         if (f2.itw)
                         {
-                            EtcFunction.a(id);
+                            EtcFunction.ReleaseSpecLock(id);
                             ShowNotice((string)global::g.kk.abok(), global::EvviZo.My.MyProject.Forms.MDIParentStart);
                         }
                     }
@@ -573,7 +573,7 @@ namespace w
             {
                 // Remembers the text on entry so that an unparsable entry can be put back on
                 // leave.
-                rnt = ((TextBox)sender).Text;
+                text_date_on_enter = ((TextBox)sender).Text;
             }
 
             internal static void DateTextBox_Leave(object sender, EventArgs args)
@@ -587,9 +587,9 @@ namespace w
                 }
                 else
                 {
-                    textBox.Text = rnt;
+                    textBox.Text = text_date_on_enter;
                 }
-                rnt = "";
+                text_date_on_enter = "";
             }
 
             internal static bool CheckPassword(ac.PasswordType type)

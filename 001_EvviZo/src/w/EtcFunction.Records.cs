@@ -22,7 +22,7 @@ namespace w
 
 		// INSERT of a new customer / pet (the caller appends the id query); the same statements
 		// as FormReceptionEpark.BuildInsertCustomerSql / BuildInsertPetSql, stamped with now.
-		internal static string xhe(System.Data.SqlClient.SqlCommand cmd, string cust_no, string cust_name_family, string cust_name_first, string now)
+		internal static string BuildCustomerInsertSql(System.Data.SqlClient.SqlCommand cmd, string cust_no, string cust_name_family, string cust_name_first, string now)
 		{
 			cmd.Parameters.Clear();
 			System.Text.StringBuilder sb = new System.Text.StringBuilder();
@@ -50,7 +50,7 @@ namespace w
 			return sb.ToString();
 		}
 
-		internal static string a(System.Data.SqlClient.SqlCommand cmd, int customer_id, string karte_no, string pet_name, string now)
+		internal static string BuildPetInsertSql(System.Data.SqlClient.SqlCommand cmd, int customer_id, string karte_no, string pet_name, string now)
 		{
 			string cust_no = karte_no.Split('-')[0];
 			cmd.Parameters.Clear();

@@ -24,7 +24,7 @@ namespace w
 		}
 
 		// Whether HKEY_CLASSES_ROOT has the key.
-		internal static bool xfk(string key)
+		internal static bool ClassesRootKeyExists(string key)
 		{
 			using (RegistryKey found = Registry.ClassesRoot.OpenSubKey(key))
 			{
@@ -33,7 +33,7 @@ namespace w
 		}
 
 		// The ProgID an extension is registered under ("" when none).
-		internal static string b(string extension)
+		internal static string GetProgId(string extension)
 		{
 			using (RegistryKey found = Registry.ClassesRoot.OpenSubKey(extension))
 			{

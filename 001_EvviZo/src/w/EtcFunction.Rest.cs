@@ -15,57 +15,57 @@ namespace w
 	static partial class EtcFunction
 	{
 		// Run log files and helper programs (hidden names).
-		private static string rqe = Conversions.ToString(kk.bzic());
+		private static string run_log_file = Conversions.ToString(kk.bzic());
 
-		private static string rqp = Conversions.ToString(kk.bzid());
+		private static string text_log_file = Conversions.ToString(kk.bzid());
 
-		private static string rqa = Conversions.ToString(kk.bzie());
+		private static string linked_app_name = Conversions.ToString(kk.bzie());
 
-		private static string rqb = Conversions.ToString(kk.bzif());
+		private static string linked_app_path = Conversions.ToString(kk.bzif());
 
-		private static string rqc = Conversions.ToString(kk.bzig());
+		private static string pet_link_out_file = Conversions.ToString(kk.bzig());
 
-		private static string rqd = Conversions.ToString(kk.bzih());
+		private static string pet_link_in_file = Conversions.ToString(kk.bzih());
 
-		private static string rqh = Conversions.ToString(kk.bzii());
+		private static string viewer_app_path = Conversions.ToString(kk.bzii());
 
-		internal static string rqi = Conversions.ToString(kk.bzij());
+		internal static string helper_app_path = Conversions.ToString(kk.bzij());
 
-		private static string rpc = Conversions.ToString(kk.bzik());
+		private static string registry_flag_name = Conversions.ToString(kk.bzik());
 
-		private static Regex rqf = new Regex(Conversions.ToString(kk.bzil()));
+		private static Regex first_filter_pattern = new Regex(Conversions.ToString(kk.bzil()));
 
-		private static Regex rqg = new Regex(Conversions.ToString(kk.bzim()));
+		private static Regex second_filter_pattern = new Regex(Conversions.ToString(kk.bzim()));
 
 		// Field count of the spec import file: the columns of CreateDataTable.
-		private static int rpb = 26;
+		private static int spec_import_field_count = 26;
 
 		// The master rows LoadSys reads.
-		internal static System.Data.DataTable rnz;
+		internal static System.Data.DataTable sys_table;
 
 		// The notice shown by ShowNotice and the wait form of ShowWaitForm.
-		private static EvviZo.FormNotice rnp;
+		private static EvviZo.FormNotice frm_notice_print;
 
-		private static ProgressForm rnq;
+		private static ProgressForm frm_wait;
 
 		// Text saved on entering a text box, restored on leaving it.
-		private static string rno;
+		private static string text_amount_on_enter;
 
-		private static string rnt;
+		private static string text_date_on_enter;
 
-		private static PictureBox rnn;
+		private static PictureBox pic_cover;
 
 		// Calendar shown by ShowCalender.
-		private static EvviZo.FormCalendar rnr;
+		private static EvviZo.FormCalendar _frm_calendar;
 
 		// Form being animated by SetAnimation / SetAnimationBottomUp: target height, step, final place.
-		private static Form rnu;
+		private static Form frm_animation;
 
-		private static int rnv;
+		private static int animation_step;
 
-		private static int rnw;
+		private static int animation_height;
 
-		private static System.Drawing.Point rny;
+		private static System.Drawing.Point animation_location;
 
 		internal static EvviZo.FormNotice frm_notice;
 
@@ -102,16 +102,16 @@ namespace w
 		}
 
 		/// <summary>
-		/// Writes one line to the text log (see xii).
+		/// Writes one line to the text log (see WriteTextLog).
 		/// </summary>
 		internal static void WriteLog(string text)
 		{
-			xii(text);
+			WriteTextLog(text);
 		}
 
 		internal static void xhx(string text)
 		{
-			xii(text);
+			WriteTextLog(text);
 		}
 
 		internal static void DeleteFiles(List<string> paths)
@@ -136,7 +136,7 @@ namespace w
 		/// <summary>
 		/// MAC address of the first working network adapter; empty when there is none.
 		/// </summary>
-		internal static string z()
+		internal static string GetMacAddress()
 		{
 			foreach (NetworkInterface adapter in NetworkInterface.GetAllNetworkInterfaces())
 			{
@@ -155,7 +155,7 @@ namespace w
 		/// <summary>
 		/// IPv4 address of this PC.
 		/// </summary>
-		internal static string q()
+		internal static string GetIpAddress()
 		{
 			return ә.GetLocalIPv4Address();
 		}
@@ -251,10 +251,10 @@ namespace w
 			ә.CloseNotice();
 		}
 
-		// Settings of the record export (set by a(petId, hokenMode)): quote the fields, and the file layout.
-		internal static bool rpo;
+		// Settings of the record export (set by CreateRecordInfoFile(petId, hokenMode)): quote the fields, and the file layout.
+		internal static bool record_quote_values;
 
-		internal static int rpy;
+		internal static int record_sex_text_style;
 
 		/// <summary>
 		/// Left part of a text up to byte_pos bytes of Shift_JIS, never cutting a double-byte
@@ -400,7 +400,7 @@ namespace w
 		/// <summary>
 		/// Place of a control in its form's client area.
 		/// </summary>
-		internal static System.Drawing.Point a(Control f)
+		internal static System.Drawing.Point GetClientLocation(Control f)
 		{
 			Form form = f.FindForm();
 			System.Drawing.Point screen = (f.Parent == null) ? f.Location : f.Parent.PointToScreen(f.Location);
@@ -410,7 +410,7 @@ namespace w
 		/// <summary>
 		/// Releases the lock of a spec held by any PC (after the user confirmed it).
 		/// </summary>
-		internal static void a(int id)
+		internal static void ReleaseSpecLock(int id)
 		{
 			using (System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(ac.ConnectionString1))
 			{
@@ -424,20 +424,20 @@ namespace w
 
 		// Brings another program's window to the front.
 		[System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint = "SwitchToThisWindow")]
-		private static extern void a(IntPtr hWnd, bool fAltTab);
+		private static extern void SwitchToThisWindow(IntPtr hWnd, bool fAltTab);
 
 		/// <summary>
 		/// Writes an error text to the run log, as given.
 		/// </summary>
 		internal static void xho(string text)
 		{
-			xii(text);
+			WriteTextLog(text);
 		}
 
 		/// <summary>
 		/// Removes the work file the external tool wrote once it has been read.
 		/// </summary>
-		internal static void xfq(string path)
+		internal static void DeleteWorkFile(string path)
 		{
 			File.Delete(path);
 		}
@@ -445,7 +445,7 @@ namespace w
 		/// <summary>
 		/// Makes sure the run log folder exists before the log is written.
 		/// </summary>
-		internal static void xfc()
+		internal static void CreateRunLogFolder()
 		{
 			string path = System.Reflection.Assembly.GetExecutingAssembly().Location;
 			Directory.CreateDirectory(Path.GetDirectoryName(Path.GetDirectoryName(path)) + kk.aaql());

@@ -361,13 +361,13 @@ namespace w
                                     continue;
                                 }
                                 string[] columns = Strings.Split(line, kk.ypl(), -1, CompareMethod.Binary);
-                                // Only lines with at least rpb fields are loaded. Shorter lines
-                                // are dropped silently, and fields beyond rpb are ignored. rpb
+                                // Only lines with at least spec_import_field_count fields are loaded. Shorter lines
+                                // are dropped silently, and fields beyond spec_import_field_count are ignored. spec_import_field_count
                                 // must not exceed the 26 columns from CreateDataTable, or Rows.Add
                                 // throws and the catch below shows the error.
-                                if (columns.Length >= rpb) {
+                                if (columns.Length >= spec_import_field_count) {
                                     System.Collections.Generic.List<object> values = new System.Collections.Generic.List<object>();
-                                    int first = 0, last = checked(rpb - 1), columnIndex = first;
+                                    int first = 0, last = checked(spec_import_field_count - 1), columnIndex = first;
                                     for (; columnIndex <= last; columnIndex = checked(columnIndex + 1)) {
                                         values.Add(columns[columnIndex]);
                                     }
@@ -385,7 +385,7 @@ namespace w
                 }
             } finally {
                 if (File.Exists(outputPath)) {
-                    xfq(outputPath);
+                    DeleteWorkFile(outputPath);
                 }
             }
         }
@@ -575,7 +575,7 @@ namespace w
         internal static bool IsRegistryFlagSet() {
             bool result = false;
             try {
-                string value = GetRegValue(kk.zac(), rpc, "");
+                string value = GetRegValue(kk.zac(), registry_flag_name, "");
                 if (Operators.CompareString(value, kk.zaf(), false) == 0) {
                     result = true;
                 } else {

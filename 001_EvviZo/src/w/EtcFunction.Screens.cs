@@ -12,7 +12,7 @@ namespace w
 		// F10 on Home: this PC's name and addresses and the program version.
 		internal static void ShowPCInfo()
 		{
-			MessageBox.Show(Environment.MachineName + Environment.NewLine + q() + Environment.NewLine + z() + Environment.NewLine + Application.ProductVersion, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information);
+			MessageBox.Show(Environment.MachineName + Environment.NewLine + GetIpAddress() + Environment.NewLine + GetMacAddress() + Environment.NewLine + Application.ProductVersion, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information);
 		}
 
 		// The debug confirmation is asked for only when the program's debug setting is on.
@@ -27,7 +27,7 @@ namespace w
 			string code = Interaction.InputBox("DEBUG", Application.ProductName, "");
 			if (code != "")
 			{
-				xii(DateAndTime.Now.ToString() + " DEBUG " + code);
+				WriteTextLog(DateAndTime.Now.ToString() + " DEBUG " + code);
 			}
 		}
 
@@ -83,13 +83,13 @@ namespace w
 		}
 
 		// The karte the consult history screen opens next.
-		internal static void xht(string karte_no)
+		internal static void SetNextKarteNo(string karte_no)
 		{
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = karte_no;
 		}
 
 		// The customer whose pets are being read becomes the main window's selected customer.
-		internal static void xgr(string cust_no)
+		internal static void SetSelectedCustNo(string cust_no)
 		{
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = cust_no;
 		}
@@ -108,7 +108,7 @@ namespace w
 
 		// Releases a pop-up or dialog whose result the karte has read (as DropDownFilaria_FormClosed does with Dispose);
 		// a modal dialog is released through its message queue, so that its ShowDialog ends first.
-		internal static void x(System.Windows.Forms.Form form)
+		internal static void ReleaseDialog(System.Windows.Forms.Form form)
 		{
 			if (form.Modal)
 			{
@@ -146,13 +146,13 @@ namespace w
 
 		// FormAccount.ReturnToHome, FormAccount.V (the sub display's colours): a second
 		// screen, the customer's, is connected.
-		internal static bool xhn()
+		internal static bool IsSubDisplayConnected()
 		{
 			return System.Windows.Forms.Screen.AllScreens.Length > 1;
 		}
 
 		// FormAccount.ReturnToHome: the sub displays the accounting showed close.
-		internal static void d()
+		internal static void CloseSubDisplays()
 		{
 			System.Windows.Forms.FormCollection forms = System.Windows.Forms.Application.OpenForms;
 			for (int i = forms.Count - 1; i >= 0; i--)

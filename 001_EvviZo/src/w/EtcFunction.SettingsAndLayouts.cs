@@ -431,7 +431,7 @@ namespace w
 		/// Maps a paper format to its layout name. Any format other than B5PORT or B6LAND,
 		/// including null, gives the same layout as A4PORT.
 		/// </summary>
-		static internal string rqs(string paperFormat)
+		static internal string GetLayoutByPaper(string paperFormat)
 		{
 			string layout = "";
 			if (Operators.CompareString(paperFormat, ac.A4PORT, false) == 0)
@@ -462,10 +462,10 @@ namespace w
 		/// </summary>
 		static internal IntPtr LoadLayoutFile(string name, string layout)
 		{
-			string path = EtcFunction.c(name, layout);
+			string path = EtcFunction.GetLayoutFilePath(name, layout);
 			if (!File.Exists(path))
 			{
-				path = EtcFunction.g(name, layout);
+				path = EtcFunction.GetSharedLayoutFilePath(name, layout);
 			}
 
 			IntPtr buffer = global::System.IntPtr.Zero;
@@ -504,7 +504,7 @@ namespace w
 		/// The folder under the startup path is created if missing, so this call has a file-system
 		/// side effect even when only a path is wanted.
 		/// </summary>
-		static internal string c(string name, string layout)
+		static internal string GetLayoutFilePath(string name, string layout)
 		{
 			string text = System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, Conversions.ToString(global::g.kk.abea()));
 			if (!Directory.Exists(text))
@@ -525,7 +525,7 @@ namespace w
 		/// file. For example, w4 and wk both use abeb, and wf, wI, wn, wi, oj, ol, om, op and ot
 		/// all use abed.
 		/// </summary>
-		static internal string g(string name, string layout)
+		static internal string GetSharedLayoutFilePath(string name, string layout)
 		{
 			string text = System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, Conversions.ToString(global::g.kk.abea()));
 			if (!Directory.Exists(text))

@@ -31,7 +31,7 @@ namespace w
 		}
 
 		// A typed date is accepted when it reads as a date; else err says why.
-		internal static bool a(string date_text, ref string err)
+		internal static bool CheckDate(string date_text, ref string err)
 		{
 			if (Information.IsDate(date_text))
 			{
@@ -43,19 +43,19 @@ namespace w
 		}
 
 		// A typed month (year and month) is accepted when it reads as a date; else err says why.
-		internal static bool w(string month_text, ref string err)
+		internal static bool CheckMonth(string month_text, ref string err)
 		{
-			return a(month_text, ref err);
+			return CheckDate(month_text, ref err);
 		}
 
 		// FormDM.a: the date a period box holds, written out in full; "" when it holds no date.
-		internal static string x(string text)
+		internal static string ToFullDate(string text)
 		{
 			return Microsoft.VisualBasic.Information.IsDate(text) ? Microsoft.VisualBasic.CompilerServices.Conversions.ToDate(text).ToString("yyyy/MM/dd") : "";
 		}
 
 		// A date as the VitaCR file writes it (yyyyMMdd); not a date gives "".
-		internal static string xgm(object date)
+		internal static string ToCompactDate(object date)
 		{
 			if (date == null || !Information.IsDate(date))
 			{
@@ -66,13 +66,13 @@ namespace w
 
 		// Half-width katakana for the export files: the long vowel mark and spaces in their
 		// half-width forms.
-		internal static string q(string text)
+		internal static string NarrowKanaMarks(string text)
 		{
 			return (text ?? "").Replace('ー', 'ｰ').Replace('－', '-').Replace('　', ' ');
 		}
 
 		// A person's name as the export files write it: family and first name with the separator.
-		internal static string x(string last_name, string first_name)
+		internal static string JoinName(string last_name, string first_name)
 		{
 			return last_name + (string)global::g.kk.xtr() + first_name;
 		}
@@ -93,7 +93,7 @@ namespace w
 		/// The value of one item in the web connector's result text: the rest of the first line that
 		/// starts with key, without the separator that follows the key. "" when no line has it.
 		/// </summary>
-		internal static string F(string text, string key)
+		internal static string GetResultValue(string text, string key)
 		{
 			if (string.IsNullOrEmpty(text) || string.IsNullOrEmpty(key))
 			{

@@ -407,12 +407,12 @@ namespace w
         private static int VFD_COM_DISP()
         {
             DateTime dt_now = DateTime.Now;
-            TimeSpan ts = (dt_now - rox);
-            // Calls within 1.25 s of the last send return 1 without sending. rox is shared with
+            TimeSpan ts = (dt_now - vfd_last_send);
+            // Calls within 1.25 s of the last send return 1 without sending. vfd_last_send is shared with
             // the driver route, so a send on either route holds off both.
             if (ts.TotalMilliseconds < 1250) //1.25초 이내에는 실행 안함
                 return 1;
-            rox = DateTime.Now;
+            vfd_last_send = DateTime.Now;
            
             int ret_val = -1;
 
@@ -423,7 +423,7 @@ namespace w
                 try
                 {
                     // The port is opened and closed for each send, so no handle stays open between
-                    // calls; this is separate from the long-lived port in rov.
+                    // calls; this is separate from the long-lived port in vfd_port.
                     using (System.IO.Ports.SerialPort port = new System.IO.Ports.SerialPort())
                     {
                         port.PortName = COMPort;
@@ -460,13 +460,13 @@ namespace w
 
         /// <summary>
         /// Any port already held is closed first so only one is ever held. On failure the message
-        /// box is shown and rov may still hold the unopened port object.
+        /// box is shown and vfd_port may still hold the unopened port object.
         /// </summary>
         private static bool VFD_COM_OPEN()
         {
             bool ret_val = false;
 
-            if (rov != null)
+            if (vfd_port != null)
             {
                 VFD_COM_CLOSE();
             }
@@ -477,15 +477,15 @@ namespace w
             {
                 try
                 {
-                    rov = new System.IO.Ports.SerialPort();
+                    vfd_port = new System.IO.Ports.SerialPort();
 
-                    rov.PortName = COMPort;
-                    rov.BaudRate = 9600;
-                    rov.Parity = System.IO.Ports.Parity.None;
-                    rov.DataBits = 8;
-                    rov.StopBits = System.IO.Ports.StopBits.One;
+                    vfd_port.PortName = COMPort;
+                    vfd_port.BaudRate = 9600;
+                    vfd_port.Parity = System.IO.Ports.Parity.None;
+                    vfd_port.DataBits = 8;
+                    vfd_port.StopBits = System.IO.Ports.StopBits.One;
 
-                    rov.Open();
+                    vfd_port.Open();
 
                     ret_val = true;
                 }
@@ -512,12 +512,12 @@ namespace w
 
             if (ClinicSettings.H() == 1) //COM포트로 쏠 때만
             {
-                if (rov != null)
+                if (vfd_port != null)
                 {
-                    if (rov.IsOpen)
-                        rov.Close();
-                    rov.Dispose();
-                    rov = null;
+                    if (vfd_port.IsOpen)
+                        vfd_port.Close();
+                    vfd_port.Dispose();
+                    vfd_port = null;
                 }
             }
         }
@@ -528,14 +528,14 @@ namespace w
             int ret_val = -1;
 
             DateTime dt_now = DateTime.Now;
-            TimeSpan ts = (dt_now - rox);
+            TimeSpan ts = (dt_now - vfd_last_send);
             if (ts.TotalMilliseconds < 1250) //1.25초 이내에는 실행 안함
                 return 1;
-            rox = DateTime.Now;
+            vfd_last_send = DateTime.Now;
 
-            // roy stays set until the exit handler clears it, so while a driver process runs, new
+            // vfd_process stays set until the exit handler clears it, so while a driver process runs, new
             // requests return 1 without starting another.
-            if (roy != null) return 1;
+            if (vfd_process != null) return 1;
 
             string VFDpath = Path.GetFullPath(ac.nf);
             // Both the driver and the helper file must exist; either missing returns 0 before any
@@ -558,30 +558,30 @@ namespace w
 
             try
             {
-                roy = new Process();
-                roy.StartInfo.FileName = VFDpath;
+                vfd_process = new Process();
+                vfd_process.StartInfo.FileName = VFDpath;
                 // Exited is raised on the main form's thread, so the handler may show message
-                // boxes and clear roy without locking.
-                roy.SynchronizingObject = global::EvviZo.My.MyProject.Forms.MDIParentStart;
-                roy.Exited += new System.EventHandler(VFD_COM_exited);
-                roy.EnableRaisingEvents = true;
+                // boxes and clear vfd_process without locking.
+                vfd_process.SynchronizingObject = global::EvviZo.My.MyProject.Forms.MDIParentStart;
+                vfd_process.Exited += new System.EventHandler(VFD_COM_exited);
+                vfd_process.EnableRaisingEvents = true;
 
                 string test_cmd = Res_Common.VFD2ndVal;
 
-                roy.StartInfo.Arguments = Res_Common.대문자분리문자 + test_cmd + Res_Common.대문자분리문자;
+                vfd_process.StartInfo.Arguments = Res_Common.대문자분리문자 + test_cmd + Res_Common.대문자분리문자;
 
-                roy.Start();
+                vfd_process.Start();
             }
             catch (Exception ex)
             {
                 ret_val = 999;
-                // Clearing roy here matters: left set, the check above would block every later
+                // Clearing vfd_process here matters: left set, the check above would block every later
                 // request.
-                if (roy != null)
+                if (vfd_process != null)
                 {
-                    roy.Close();
-                    roy.Dispose();
-                    roy = null;
+                    vfd_process.Close();
+                    vfd_process.Dispose();
+                    vfd_process = null;
                 }
                 MessageBox.Show(Res_MSG.사인전송오류 + ex.Message, Res_Common.전광판오류1, MessageBoxButtons.OK, MessageBoxIcon.Warning);
 
@@ -598,7 +598,7 @@ namespace w
         {
             // Exit codes 0, 1 and 999 are silent, 9 shows the not-supported message, and any other
             // code is reported with its number.
-            int ExitCode = roy.ExitCode;
+            int ExitCode = vfd_process.ExitCode;
             switch (ExitCode)
             {
                 case 0: //정상
@@ -614,13 +614,13 @@ namespace w
                     MessageBox.Show(Res_MSG.처리불가오류펑션코드 + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(ExitCode), Res_Common.전광판오류1, MessageBoxButtons.OK, MessageBoxIcon.Warning);
                     break;
             }
-            // roy is released after every exit so the next display request can start a new
+            // vfd_process is released after every exit so the next display request can start a new
             // process.
-            if (roy != null)
+            if (vfd_process != null)
             {
-                roy.Close();
-                roy.Dispose();
-                roy = null;
+                vfd_process.Close();
+                vfd_process.Dispose();
+                vfd_process = null;
             }
 
             return;
@@ -697,20 +697,20 @@ namespace w
 
         internal static int get_line_count(TextBox tb)
         {
-            // Sends the roz message to the text box handle and returns its result as the line
+            // Sends the EM_GETLINECOUNT message to the text box handle and returns its result as the line
             // count.
-            int ret_val = a(tb.Handle, roz, 0, 0);
+            int ret_val = SendMessage(tb.Handle, EM_GETLINECOUNT, 0, 0);
 
             return ret_val;
         }
 
         internal static void scroll_lines(TextBox tb, int count)
         {
-            // Sends the rpa message count times with 1 as its parameter; zero or a negative count
+            // Sends the EM_SCROLL message count times with 1 as its parameter; zero or a negative count
             // sends nothing.
             for (int i = 0; i <= count - 1; i++)
             {
-                a(tb.Handle, rpa, 1, 0);
+                SendMessage(tb.Handle, EM_SCROLL, 1, 0);
             }
         }
     } //class정의 끝부분

@@ -130,19 +130,19 @@ namespace w
 		/// カレンダーフォーム
 		/// </summary>
 		static FormCalendar frm_calendar {
-			get { return rnr; }
+			get { return _frm_calendar; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
 				FormClosedEventHandler _event_delegate = frm_calendar_FormClosed;
 
-				if (rnr != null) {
-					rnr.FormClosed -= _event_delegate;
+				if (_frm_calendar != null) {
+					_frm_calendar.FormClosed -= _event_delegate;
 				}
 
-				rnr = value;
+				_frm_calendar = value;
 
-				if (rnr != null) {
-					rnr.FormClosed += _event_delegate;
+				if (_frm_calendar != null) {
+					_frm_calendar.FormClosed += _event_delegate;
 				}
 			}
 		}
@@ -927,20 +927,20 @@ namespace w
 		/// </summary>
 		static void SetTimer1_Tick(Object ob, EventArgs ee)
 		{
-			rnu.Invalidate();
+			frm_animation.Invalidate();
 			System.Windows.Forms.Timer timer = (System.Windows.Forms.Timer)ob;
 
-			// Grows the height by rnv on each tick until less than one step remains. Then it snaps
-			// to rnw exactly and stops the timer.
-			if (rnu.Size.Height < rnw && rnw - rnu.Size.Height >= rnv) {
-				rnu.Size = new Size(rnu.Size.Width, rnu.Size.Height + rnv);
+			// Grows the height by animation_step on each tick until less than one step remains. Then it snaps
+			// to animation_height exactly and stops the timer.
+			if (frm_animation.Size.Height < animation_height && animation_height - frm_animation.Size.Height >= animation_step) {
+				frm_animation.Size = new Size(frm_animation.Size.Width, frm_animation.Size.Height + animation_step);
 			} else {
-				rnu.Size = new Size(rnu.Size.Width, rnw);
+				frm_animation.Size = new Size(frm_animation.Size.Width, animation_height);
 				timer.Enabled = false;
-				rnu.Invalidate();
+				frm_animation.Invalidate();
 			}
 
-			rnu.Update();
+			frm_animation.Update();
 		}
 
 		/// <summary>
@@ -956,22 +956,22 @@ namespace w
 		/// </summary>
 		static void SetTimer1_Tick2(Object ob, EventArgs ee)
 		{
-			rnu.Invalidate();
+			frm_animation.Invalidate();
 			System.Windows.Forms.Timer timer = (System.Windows.Forms.Timer)ob;
 
-			if (rnu.Size.Height < rnw && rnw - rnu.Size.Height >= rnv) {
-				rnu.Size = new Size(rnu.Size.Width, rnu.Size.Height + rnv);
+			if (frm_animation.Size.Height < animation_height && animation_height - frm_animation.Size.Height >= animation_step) {
+				frm_animation.Size = new Size(frm_animation.Size.Width, frm_animation.Size.Height + animation_step);
 				// Moving the top up by the same amount as the growth keeps the bottom edge fixed.
-				// The last step puts the form back at rny.
-				rnu.Location = new Point(rnu.Left, rnu.Top - rnv);
+				// The last step puts the form back at animation_location.
+				frm_animation.Location = new Point(frm_animation.Left, frm_animation.Top - animation_step);
 			} else {
-				rnu.Size = new Size(rnu.Size.Width, rnw);
-				rnu.Location = rny;
+				frm_animation.Size = new Size(frm_animation.Size.Width, animation_height);
+				frm_animation.Location = animation_location;
 				timer.Enabled = false;
-				rnu.Invalidate();
+				frm_animation.Invalidate();
 			}
 
-			rnu.Update();
+			frm_animation.Update();
 		}
 
 		/// <summary>

@@ -71,7 +71,7 @@ namespace w
         {
             TextBox textBox = (TextBox)sender;
             string errorMessage = "";
-            if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
+            if (global::w.EtcFunction.CheckDate(textBox.Text, ref errorMessage))
             {
                 textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                 hyn = "";
@@ -168,7 +168,7 @@ namespace w
             string errorMessage = "";
             if (Operators.CompareString(textBox.Text, "", false) != 0)
             {
-                if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
+                if (global::w.EtcFunction.CheckDate(textBox.Text, ref errorMessage))
                 {
                     textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                 }
@@ -234,7 +234,7 @@ namespace w
             string errorMessage = "";
             if (Operators.CompareString(textBox.Text, "", false) != 0)
             {
-                if (global::w.EtcFunction.a(textBox.Text, ref errorMessage))
+                if (global::w.EtcFunction.CheckDate(textBox.Text, ref errorMessage))
                 {
                     textBox.Text = Conversions.ToDate(textBox.Text).ToString((string)Res.ydn());
                 }
