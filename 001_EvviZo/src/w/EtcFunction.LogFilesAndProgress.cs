@@ -242,7 +242,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <returns></returns>
-            internal static string[] bbuj(string f)
+            internal static string[] CalcAgeAndMonth(string f)
             {
                 string[] strWordAgeMonth = { "", "" };
 
@@ -275,7 +275,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <returns></returns>
-            internal static string[] υ(DateTime f)
+            internal static string[] CalcAgeAndMonth(DateTime f)
             {
                 // Age counts whole years and months as of now. A day of month not yet reached
                 // takes one month off, and a negative month borrows a year.
@@ -304,7 +304,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static string[] υ(string f, string i)
+            internal static string[] CalcAgeAndMonth(string f, string i)
             {
                 string[] strWordAgeMonth = { "", "" };
 
@@ -331,7 +331,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static string[] υ(DateTime f, DateTime i)
+            internal static string[] CalcAgeAndMonth(DateTime f, DateTime i)
             {
                 // Example: birth 2015-08-20, target 2024-03-10. That gives 9 years, -5 months and
                 // -10 days, then -6 months, then 8 years and 6 months.
@@ -359,7 +359,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void υ(object f, EventArgs i)
+            internal static void ChangeControlBackColor_Enter(object f, EventArgs i)
             {
                 System.Drawing.Color c = System.Drawing.Color.LemonChiffon;
                 bool b = true;
@@ -387,7 +387,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvf(object f, EventArgs i)
+            internal static void ChangeControlBackColor_Leave(object f, EventArgs i)
             {
                 // Restores the normal window background on leave.
                 System.Drawing.Color c = System.Drawing.SystemColors.Window;
@@ -414,7 +414,7 @@ namespace w
             /// コントロールの表示を暗くした画像で覆う
             /// </summary>
             /// <param name="f"></param>
-            internal static void υ(Control f)
+            internal static void CoverWithDarkImage(Control f)
             {
                 pic_cover = new PictureBox();
                 pic_cover.Visible = false;
@@ -476,14 +476,14 @@ namespace w
                 }
 
                 // The overlay is added as a child of the control and brought to the front, so it
-                // covers the control until bbtp disposes it.
+                // covers the control until RemoveDarkCover disposes it.
                 f.Controls.Add(pic_cover);
                 pic_cover.BringToFront();
             }
             /// <summary>
             /// 重ねた画像を破棄する
             /// </summary>
-            internal static void bbtp()
+            internal static void RemoveDarkCover()
             {
                 if (pic_cover != null)
                 {
@@ -500,7 +500,7 @@ namespace w
             /// <param name="i"></param>
             /// <returns></returns>
             /// <remarks></remarks>
-            internal static string υ(string f, System.Windows.Forms.Label i)
+            internal static string GetAjustLengthString(string f, System.Windows.Forms.Label i)
             {
                 string result = f;
 
@@ -549,7 +549,7 @@ namespace w
             /// </param>
             /// <returns></returns>
             /// <remarks></remarks>
-            internal static string υ(string f, int i, ref Graphics k, Font l)
+            internal static string GetAjustLengthString(string f, int i, ref Graphics k, Font l)
             {
                 // StringFormatに標準的な文字フォーマットを設定
                 StringFormat sf = new StringFormat();
@@ -579,7 +579,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static float υ(string f, System.Drawing.Font i)
+            internal static float GetTextWidth(string f, System.Drawing.Font i)
             {
                 Label lblTemp = new Label();
 
@@ -613,7 +613,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static float bbvp(string f, System.Drawing.Font i)
+            internal static float GetTextWidthTwips(string f, System.Drawing.Font i)
             {
                 Label lblTemp = new Label();
 
@@ -648,7 +648,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static string υ(string f, int i)
+            internal static string LeftB(string f, int i)
             {
                 // Byte positions here are 1-based, following MidB.
                 string result = MidB(f, 1, i);
@@ -661,7 +661,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static string bbvq(string f, int i)
+            internal static string SubstringB(string f, int i)
             {
                 Encoding enc = Encoding.GetEncoding((string)kk.zcx());
                 byte[] fileNameByteArray = enc.GetBytes(f);
@@ -678,7 +678,7 @@ namespace w
             /// <param name="i"></param>
             /// <param name="k"></param>
             /// <returns></returns>
-            internal static string υ(string f, int i, int k)
+            internal static string SubstringB(string f, int i, int k)
             {
                 Encoding enc = Encoding.GetEncoding((string)kk.zcx());
                 byte[] fileNameByteArray = enc.GetBytes(f);
@@ -694,7 +694,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static string bbvr(string f, int i)
+            internal static string RightB(string f, int i)
             {
 
                 Encoding enc = Encoding.GetEncoding((string)kk.zcx());
@@ -710,7 +710,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static int υ(byte[] f, int i)
+            internal static int GetStrPosFromByteAry(byte[] f, int i)
             {
                 bool isZenkaku;
 
@@ -741,7 +741,7 @@ namespace w
             /// <param name="f"></param>
             /// <returns></returns>
             /// <remarks></remarks>
-            internal static bool υ(byte f)
+            internal static bool IsSjisLeadByte(byte f)
             {
                 bool result;
 
@@ -764,7 +764,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <returns></returns>
-            internal static int bbuk(string f)
+            internal static int GetByteSizeFromString(string f)
             {
 
                 Encoding enc = Encoding.GetEncoding((string)kk.zcx());
@@ -780,7 +780,7 @@ namespace w
             /// <param name="f"></param>
             /// <param name="i"></param>
             /// <returns></returns>
-            internal static string bbvs(string f, int i)
+            internal static string LeftBKeepChars(string f, int i)
             {
                 Encoding enc = Encoding.GetEncoding((string)kk.zcx());
 
@@ -822,7 +822,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void υ(object f, KeyPressEventArgs i)
+            internal static void ByteLength_KeyPress(object f, KeyPressEventArgs i)
             {
                 TextBox t = (TextBox)f;
 
@@ -842,7 +842,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvg(object f, System.EventArgs i)
+            internal static void TextBoxPasteLengthCheck(object f, System.EventArgs i)
             {
                 System.Windows.Forms.TextBox t = (System.Windows.Forms.TextBox)f;
 
@@ -875,7 +875,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvh(object f, System.EventArgs i)
+            internal static void ComboBoxPasteLengthCheck(object f, System.EventArgs i)
             {
                 System.Windows.Forms.ComboBox t = (System.Windows.Forms.ComboBox)f;
 
@@ -906,7 +906,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvt(object f, KeyPressEventArgs i)
+            internal static void NumberOnly_KeyPress(object f, KeyPressEventArgs i)
             {
                 //半角数字なら入力可能
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
@@ -924,7 +924,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvu(object f, KeyPressEventArgs i)
+            internal static void Decimal_KeyPress(object f, KeyPressEventArgs i)
             {
                 //半角数字なら入力可能
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
@@ -946,7 +946,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvv(object f, KeyPressEventArgs i)
+            internal static void NumberAndComma_KeyPress(object f, KeyPressEventArgs i)
             {
                 //半角数字なら入力可能
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
@@ -967,7 +967,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvw(object f, KeyPressEventArgs i)
+            internal static void BirthMonth_KeyPress(object f, KeyPressEventArgs i)
             {
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
                 {
@@ -991,7 +991,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvx(object f, KeyPressEventArgs i)
+            internal static void CounterCode_KeyPress(object f, KeyPressEventArgs i)
             {
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
                 {
@@ -1010,7 +1010,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvy(object f, KeyPressEventArgs i)
+            internal static void MailAddress_KeyPress(object f, KeyPressEventArgs i)
             {
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
                 {
@@ -1031,7 +1031,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvz(object f, KeyPressEventArgs i)
+            internal static void PcName_KeyPress(object f, KeyPressEventArgs i)
             {
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
                 {
@@ -1052,7 +1052,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwa(object f, KeyPressEventArgs i)
+            internal static void ItemCode_KeyPress(object f, KeyPressEventArgs i)
             {
                 // Enter is swallowed. Allowed letters are upper-cased by replacing KeyChar before
                 // it is inserted.
@@ -1074,7 +1074,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwb(object f, KeyPressEventArgs i)
+            internal static void NumberAndPercent_KeyPress(object f, KeyPressEventArgs i)
             {
 
                 if (!(i.KeyChar >= '0' & i.KeyChar <= '9'))
@@ -1091,7 +1091,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void υ(object f, KeyEventArgs i)
+            internal static void EnterKey_KeyDown(object f, KeyEventArgs i)
             {
                 Control c = (Control)f;
                 if (i.KeyCode == Keys.Return)
@@ -1108,7 +1108,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwc(object f, KeyPressEventArgs i)
+            internal static void EnterKey_KeyPress(object f, KeyPressEventArgs i)
             {
                 Control c = (Control)f; // 引数のコントロール入力情報
 
@@ -1126,7 +1126,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwd(object f, KeyPressEventArgs i)
+            internal static void MultilineEnter_KeyPress(object f, KeyPressEventArgs i)
             {
                 if (i.KeyChar == '\r')
                 {
@@ -1138,7 +1138,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwf(object f, KeyEventArgs i)
+            internal static void CtrlLeftRight_KeyDown(object f, KeyEventArgs i)
             {
                 Control c = (Control)f;
                 //Ctrl+←の防止
@@ -1152,7 +1152,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwg(object f, KeyEventArgs i)
+            internal static void CtrlAndTab_KeyDown(object f, KeyEventArgs i)
             {
 
               // Any key pressed with Ctrl, and Tab, is swallowed.
@@ -1165,7 +1165,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbwe(object f, KeyPressEventArgs i)
+            internal static void SeparatedCounterCode_KeyPress(object f, KeyPressEventArgs i)
             {
                 // Keeps a hyphenated counter code in the form "digits, separator, rest". intDigit
                 // is the number of digits before the separator. MaxLength counts the separator as
@@ -1335,7 +1335,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <returns></returns>
-            internal static int bbul(string f)
+            internal static int ParseCustCode(string f)
             {
                 // A null input gives 0. After the separators are removed, text that cannot be
                 // parsed also gives 0.
@@ -1359,10 +1359,10 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvi(object f, System.EventArgs i)
+            internal static void AmountTextBox_Enter(object f, System.EventArgs i)
             {
                 TextBox t = (TextBox)f;
-                // The displayed text is saved, so bbvj can restore it when the edited value is not
+                // The displayed text is saved, so AmountTextBox_Leave can restore it when the edited value is not
                 // numeric.
                 text_amount_on_enter = t.Text;
                 t.Text = Conversions.ToString(CastNumericFromCurrencyStr(t.Text));
@@ -1373,7 +1373,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void bbvj(object f, System.EventArgs i)
+            internal static void AmountTextBox_Leave(object f, System.EventArgs i)
             {
                 TextBox t = (TextBox)f;
 
@@ -1400,7 +1400,7 @@ namespace w
             /// </summary>
             /// <param name="f"></param>
             /// <param name="i"></param>
-            internal static void υ(object f, System.Windows.Forms.MouseEventArgs i)
+            internal static void SelectAllOnMouse(object f, System.Windows.Forms.MouseEventArgs i)
             {
                 System.Windows.Forms.TextBox t = (System.Windows.Forms.TextBox)f;
                 t.SelectAll();
@@ -1412,7 +1412,7 @@ namespace w
             /// <returns>
             /// 通知書印刷画面の参照
             /// </returns>
-            internal static EvviZo.FormNotice bbtq()
+            internal static EvviZo.FormNotice GetNoticePrintForm()
             {
                 // Returns the stored notice screen, or null if none has been set.
                 EvviZo.FormNotice FormNotice = frm_notice_print;
@@ -1421,14 +1421,14 @@ namespace w
             /// <summary>
             /// 通知書印刷画面の参照を設定する
             /// </summary>
-            internal static void υ(EvviZo.FormNotice f)
+            internal static void SetNoticePrintForm(EvviZo.FormNotice f)
             {
                 frm_notice_print = f;
             }
             /// <summary>
             /// 通知書印刷画面を表示する
             /// </summary>
-            internal static void bbum(string f)
+            internal static void ShowNoticePrintForm(string f)
             {
                 // 通知書印刷画面のインスタンスを削除する
                 EraseNotice();
