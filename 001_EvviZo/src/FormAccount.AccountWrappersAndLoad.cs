@@ -1212,8 +1212,8 @@ namespace EvviZo
 
         private void ReturnToHome(object sender, EventArgs e)
         {
-            // w.EtcFunction.b() always runs. w.EtcFunction.CloseSubDisplays() follows only when w.EtcFunction.IsSubDisplayConnected() reports true.
-            global::w.EtcFunction.b();
+            // w.EtcFunction.BeforeModeChange() always runs. w.EtcFunction.CloseSubDisplays() follows only when w.EtcFunction.IsSubDisplayConnected() reports true.
+            global::w.EtcFunction.BeforeModeChange();
             if (global::w.EtcFunction.IsSubDisplayConnected())
             {
                 global::w.EtcFunction.CloseSubDisplays();
@@ -1246,7 +1246,7 @@ namespace EvviZo
             }
 
             // This step runs only after the check above has passed, or when kum is not 1.
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
             RaiseFormHiding(sender, e);
         }

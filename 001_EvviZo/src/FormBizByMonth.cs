@@ -344,7 +344,7 @@ namespace EvviZo
         {
             // The mode is changed before FormHiding is raised, so subscribers already see the
             // sales mode when they handle the event.
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
             RaiseFormHiding(sender, e);
             HideForm();

@@ -47,7 +47,7 @@ namespace EvviZo
 
         private void btn_back_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             // The mode is switched to sales before FormHiding is raised, so listeners already see
             // the sales mode.
             global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;

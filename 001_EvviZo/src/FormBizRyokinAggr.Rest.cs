@@ -29,7 +29,7 @@ namespace EvviZo
         // Leaving the screen: the common step, then the host is told.
         private void __btn_back_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             FormHidingEventHandler handler = FormHiding;
             if (handler != null)
             {

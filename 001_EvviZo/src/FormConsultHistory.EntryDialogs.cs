@@ -991,7 +991,7 @@ namespace EvviZo
 			}
 			else
 			{
-				global::w.EtcFunction.h();
+				global::w.EtcFunction.BeforeModeChange();
 			}
 		}
 

@@ -204,7 +204,7 @@ namespace EvviZo
 		private void nub(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -212,7 +212,7 @@ namespace EvviZo
 		private void nuc(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -220,7 +220,7 @@ namespace EvviZo
 		private void nud(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}

@@ -185,7 +185,7 @@ namespace EvviZo
         }
         private void zV(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
             zR(RuntimeHelpers.GetObjectValue(sender), e);
         }

@@ -47,7 +47,7 @@ namespace EvviZo
 				} catch (Exception ex) {
 					// Written to the run log, not shown: a message box here would re-activate the
 					// screen and reload again.
-					global::w.EtcFunction.xho(ex.Message);
+					global::w.EtcFunction.LogError(ex.Message);
 				}
 			}
 			m_vTblVisitorList_All = all;

@@ -103,7 +103,7 @@ namespace EvviZo
 
 		private void btn_home_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -111,7 +111,7 @@ namespace EvviZo
 
 		private void btn_search_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -119,7 +119,7 @@ namespace EvviZo
 
 		private void btn_custinfo_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -127,7 +127,7 @@ namespace EvviZo
 
 		private void btn_reserve_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -888,10 +888,10 @@ namespace EvviZo
 				return;
 			}
 			int customer_id = Conversions.ToInteger(dlg.customer_id);
-			if (global::w.EtcFunction.F(customer_id)) {
+			if (global::w.EtcFunction.HasVisitMemo(customer_id)) {
 				dlg.Visible = false;
 				DispVisitorList();
-				global::w.EtcFunction.xin(customer_id);
+				global::w.EtcFunction.ShowVisitMemoList(customer_id);
 				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrj()));
 			} else {
 				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrj()));
@@ -1803,7 +1803,7 @@ namespace EvviZo
 
 		private void c1tab_reception_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 
 			if (e.NewIndex == 0) {
 				//受付

@@ -44,7 +44,7 @@ namespace EvviZo
             {
                 // Written to the run log, not shown: a message box here would re-activate the
                 // screen and refresh again.
-                global::w.EtcFunction.xho(ex.Message);
+                global::w.EtcFunction.LogError(ex.Message);
             }
             CT4IC_ReserveListReload();
             ShowToDo(calendarlarge.SelectedDay);
@@ -279,21 +279,21 @@ namespace EvviZo
 
         private void CT4IC_04_btn_reception_lefttab_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
             zR(sender, e);
         }
 
         private void CT4_137_btn_custinfo_lefttab_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
             zR(sender, e);
         }
 
         private void CT4IC_06_btn_search_lefttab_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
             zR(sender, e);
         }
@@ -338,7 +338,7 @@ namespace EvviZo
 
         private void CT4IC_131_C1DockingTab1_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
         }
 
         private void CT4IC_131_C1DockingTab1_SelectedIndexChanged(object sender, EventArgs e)

@@ -64,7 +64,7 @@ namespace EvviZo
         /// <param name="e"></param>
         private void btn_home_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             global::w.EtcFunction.EraseNotice();
             // The mode is set before FormHiding fires, so the parent reads the new mode when it
             // reacts.
@@ -79,7 +79,7 @@ namespace EvviZo
         /// <param name="e"></param>
         private void btn_back_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             // The back button's Tag holds the mode number of the screen to return to, which is
             // then handed to the main window.
             int fromPage = Conversions.ToInteger(btn_back.Tag);

@@ -163,7 +163,7 @@ namespace EvviZo {
 		private void FlushErrorLog()
 		{
 			if (this.rdd != null) {
-				global::w.EtcFunction.xho(this.rdd.ToString());
+				global::w.EtcFunction.LogError(this.rdd.ToString());
 				this.rdd.Clear();
 				this.rdd = null;
 			}

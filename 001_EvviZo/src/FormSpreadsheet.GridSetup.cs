@@ -153,7 +153,7 @@ namespace EvviZo {
         }
 
         private void ButtonMode_GotFocus(object sender, EventArgs e) {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
 
             if (raw != null) {
                 raw.UseVisualStyleBackColor = true;
@@ -206,7 +206,7 @@ namespace EvviZo {
         }
 
         private void btnShosai_GotFocus(object sender, EventArgs e) {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
 
             if (rax != null) {
                 rax.UseVisualStyleBackColor = true;

@@ -341,7 +341,7 @@ namespace EvviZo
 			DialogPck7Closing.Result result = new DialogPck7Closing().showDialog();
 			if (result == DialogPck7Closing.Result.MoveSpecList)
 			{
-				global::w.EtcFunction.h();
+				global::w.EtcFunction.BeforeModeChange();
 				global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
 				HideForm(sender, e);
 				return;

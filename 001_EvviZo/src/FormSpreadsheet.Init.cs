@@ -63,14 +63,14 @@ namespace EvviZo
 
 		private void btn_home_Click(object sender, EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 			HideForm(sender, e);
 		}
 
 		private void btn_back_Click(object sender, EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SALES;
 			HideForm(sender, e);
 		}

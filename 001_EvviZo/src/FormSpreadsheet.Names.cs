@@ -102,7 +102,7 @@ public partial class FormSpreadsheet
 	{
 		if (builder != null)
 		{
-			global::w.EtcFunction.xho(builder.ToString());
+			global::w.EtcFunction.LogError(builder.ToString());
 			builder = null;
 		}
 	}

@@ -46,7 +46,7 @@ namespace EvviZo
 
 			internal static void AddErrorLog(string message)
 			{
-				global::w.EtcFunction.xho(message);
+				global::w.EtcFunction.LogError(message);
 			}
 
 			// The birthday written out as a long date ("" when it is no date).

@@ -303,7 +303,7 @@ namespace EvviZo
 			// before the work starts.
 			if (ClinicSettings.xjk())
 			{
-				EtcFunction.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
+				EtcFunction.WriteLog(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
 				rju.AddLog(kk.abpz());
 				// ClinicSettings.I() runs before the guarded call, so it is not covered by the message box
 				// below.

@@ -8,7 +8,7 @@ namespace EvviZo
         // Leaving the screen: what every screen does before it hands back (w.EtcFunction.h).
         internal static void slback()
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
         }
 
         // A typed date: true when it reads as a date, else message says why.

@@ -43,7 +43,7 @@ namespace EvviZo
             }
             catch (Exception ex)
             {
-                global::w.EtcFunction.xho(ex.Message);
+                global::w.EtcFunction.LogError(ex.Message);
             }
             _IsInitialized = true;
         }
@@ -150,7 +150,7 @@ namespace EvviZo
                 }
                 catch (Exception ex)
                 {
-                    global::w.EtcFunction.xho(ex.Message);
+                    global::w.EtcFunction.LogError(ex.Message);
                 }
             }
         }

@@ -109,11 +109,6 @@ namespace w
 			WriteTextLog(text);
 		}
 
-		internal static void xhx(string text)
-		{
-			WriteTextLog(text);
-		}
-
 		internal static void DeleteFiles(List<string> paths)
 		{
 			foreach (string path in paths)
@@ -429,7 +424,7 @@ namespace w
 		/// <summary>
 		/// Writes an error text to the run log, as given.
 		/// </summary>
-		internal static void xho(string text)
+		internal static void LogError(string text)
 		{
 			WriteTextLog(text);
 		}

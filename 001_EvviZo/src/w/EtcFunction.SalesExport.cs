@@ -62,7 +62,7 @@ namespace w
             } catch (Exception ex) {
                 ProjectData.SetProjectError(ex);
                 MessageBox.Show(kk.abak() + ex.Message, kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                 ProjectData.ClearProjectError();
                 return false;
             }
@@ -158,7 +158,7 @@ namespace w
                 } catch (Exception ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abak() + ex.Message, kk.abaw(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 }
@@ -172,7 +172,7 @@ namespace w
                 } catch (Exception ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abak() + ex.Message, kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 }
@@ -190,26 +190,26 @@ namespace w
                     // File-in-use and permission errors get their own messages naming the folder.
                     // Anything else shows the raw exception message.
                     MessageBox.Show(kk.abaz() + outputDirectory + kk.abba(), kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 } catch (UnauthorizedAccessException ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abaz() + outputDirectory + kk.abbb(), kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 } catch (Exception ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abak() + ex.Message, kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 }
             } else {
                 // No rows means no file is written. The sales id is logged and false is returned,
                 // without a message box.
-                xho(kk.abbc() + Conversions.ToString(salesId) + kk.abbd());
+                LogError(kk.abbc() + Conversions.ToString(salesId) + kk.abbd());
                 return false;
             }
             return true;

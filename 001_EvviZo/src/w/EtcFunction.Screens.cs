@@ -64,12 +64,6 @@ namespace w
 			return false;
 		}
 
-		// Called before a screen sets a new mode and hides itself.
-		internal static void h()
-		{
-			BeforeModeChange();
-		}
-
 		// A notice shown for the screen being left goes away with it.
 		internal static void BeforeModeChange()
 		{
@@ -92,18 +86,6 @@ namespace w
 		internal static void SetSelectedCustNo(string cust_no)
 		{
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = cust_no;
-		}
-
-		// The reception's names for HasVisitMemo and ShowVisitMemoList: a customer with visit
-		// memos gets the memo list when a visit is added.
-		internal static bool F(int customer_id)
-		{
-			return HasVisitMemo(customer_id);
-		}
-
-		internal static void xin(int customer_id)
-		{
-			ShowVisitMemoList(customer_id);
 		}
 
 		// Releases a pop-up or dialog whose result the karte has read (as DropDownFilaria_FormClosed does with Dispose);
@@ -135,13 +117,6 @@ namespace w
 				return;
 			}
 			ShowNotice(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(message), owner);
-		}
-
-		// FormAccount.ReturnToHome: a notice shown for the screen being left goes away with it, as on the
-		// other screens' way back (h).
-		internal static void b()
-		{
-			BeforeModeChange();
 		}
 
 		// FormAccount.ReturnToHome, FormAccount.V (the sub display's colours): a second
