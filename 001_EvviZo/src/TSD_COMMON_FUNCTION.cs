@@ -5,7 +5,7 @@ namespace EvviZo
     /// </summary>
     internal static class TSD_COMMON_FUNCTION
     {
-        // Leaving the screen: what every screen does before it hands back (w.EtcFunction.h).
+        // Leaving the screen: what every screen does before it hands back (w.EtcFunction.BeforeModeChange).
         internal static void slback()
         {
             global::w.EtcFunction.BeforeModeChange();
