@@ -905,7 +905,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetMoviePath()
         {
-            return ClinicSettings.ё.bbfu();
+            return ClinicSettings.ё.GetMoviePath();
         }
 
         /// <summary>
@@ -915,7 +915,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadNdFromDB()
         {
-            ClinicSettings.ё.bbfv();
+            ClinicSettings.ё.LoadNdTable();
         }
 
         /// <summary>
@@ -1245,7 +1245,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadReserveLabel()
         {
-            ClinicSettings.ё.bbfw();
+            ClinicSettings.ё.LoadReserveLabelTable();
         }
 
         /// <summary>
@@ -1255,7 +1255,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetRsvLblDataTable()
         {
-            return ClinicSettings.ё.bbfx();
+            return ClinicSettings.ё.GetReserveLabelTable();
         }
 
         /// <summary>
@@ -1266,7 +1266,7 @@ namespace w
         /// <remarks></remarks>
         public static Color GetLabelColor(int id)
         {
-            return ClinicSettings.ё.υ(id);
+            return ClinicSettings.ё.GetReserveLabelColor(id);
         }
 
         /// <summary>
@@ -1369,7 +1369,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadSysCoordSetting()
         {
-            ClinicSettings.ё.bbfy();
+            ClinicSettings.ё.LoadSysCoordinate();
         }
 
         /// <summary>
@@ -1379,7 +1379,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseFcr()
         {
-            return ClinicSettings.ё.bbfz();
+            return ClinicSettings.ё.GetRecord1Enabled();
         }
 
         /// <summary>
@@ -1389,7 +1389,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetFcrOutput()
         {
-            return ClinicSettings.ё.bbga();
+            return ClinicSettings.ё.GetRecord1DeviceNo();
         }
 
         /// <summary>
@@ -1399,7 +1399,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetFcrOutputPath()
         {
-            return ClinicSettings.ё.bbgb();
+            return ClinicSettings.ё.GetRecord1Path();
         }
 
         /// <summary>
@@ -1409,7 +1409,7 @@ namespace w
         /// <remarks></remarks>
         public static int _GetFcrEKarteOutput()
         {
-            return ClinicSettings.ё.bbgc();
+            return ClinicSettings.ё.GetRecord2DeviceNo();
         }
 
         /// <summary>
@@ -1419,7 +1419,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetFcrEKarteOutputPath()
         {
-            return ClinicSettings.ё.bbgd();
+            return ClinicSettings.ё.GetRecord2Path();
         }
 
         /// <summary>
@@ -1453,7 +1453,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseRegius()
         {
-            return ClinicSettings.ё.bbge();
+            return ClinicSettings.ё.GetRecord3Enabled();
         }
 
         /// <summary>
@@ -1463,7 +1463,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetRegiusOutput()
         {
-            return ClinicSettings.ё.bbgf();
+            return ClinicSettings.ё.GetRecord3DeviceNo();
         }
     }
 }
