@@ -18,7 +18,7 @@ namespace w
             {
                 if (dtClinicData == null)
                 {
-                    υ();
+                    LoadClinicDataFromDB();
                 }
                 return Conversions.ToString(dtClinicData.Rows[0][column]);
             }
@@ -71,13 +71,13 @@ namespace w
             {
                 if (rrv == null)
                 {
-                    bbey();
+                    LoadInsPlan();
                 }
                 DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + (plan_code ?? "").Replace("'", "''") + "'");
                 return (rows.Length > 0) ? rows[0] : null;
             }
 
-            internal static void υ()
+            internal static void LoadClinicDataFromDB()
             {
                 DataTable table = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CLINIC, ac.ConnectionString2))
@@ -87,80 +87,80 @@ namespace w
                 dtClinicData = table;
             }
 
-            internal static string bbcl()
+            internal static string GetDirector()
             {
                 return ClinicValue((string)global::g.kk.bzjl()) + ClinicValue((string)global::g.kk.bzjm());
             }
 
-            internal static string bbcm()
+            internal static string _GetDirectorAndInitiral()
             {
                 return ClinicValue((string)global::g.kk.bzjn()) + ClinicValue((string)global::g.kk.bzjo());
             }
 
-            internal static string bbcn()
+            internal static string GetClinicName()
             {
                 return ClinicValue((string)global::g.kk.bzjp());
             }
 
-            internal static string bbco()
+            internal static string GetClinicPostCode()
             {
                 return GetClinicPostCodeValue();
             }
 
-            internal static string υ(bool is_specsheet_addr)
+            internal static string GetClinicAddress(bool is_specsheet_addr)
             {
                 return (is_specsheet_addr && ClinicValue((string)global::g.kk.bzjv()) != "") ? ClinicValue((string)global::g.kk.bzjv()) : ClinicValue((string)global::g.kk.bzjx());
             }
 
-            internal static string bbcp()
+            internal static string GetClinicTel()
             {
                 return ClinicValue((string)global::g.kk.bzjy());
             }
 
-            internal static Image bbcq()
+            internal static Image GetClinicLogo()
             {
                 byte[] bytes = GetClinicLogoBytes();
                 return (bytes == null || bytes.Length == 0) ? null : Image.FromStream(new System.IO.MemoryStream(bytes));
             }
 
-            internal static string bbcr()
+            internal static string GetBankName()
             {
                 return ClinicValue((string)global::g.kk.bzjz());
             }
 
-            internal static string bbcs()
+            internal static string GetBankAccountNo()
             {
                 return ClinicValue((string)global::g.kk.bzka());
             }
 
-            internal static string bbct()
+            internal static string GetBankAccountName()
             {
                 return ClinicValue((string)global::g.kk.bzkb());
             }
 
-            internal static string[] bbcu()
+            internal static string[] GetVeterinarys()
             {
                 return GetVeterinaryList();
             }
 
-            internal static string[] bbcv()
+            internal static string[] GetNickNameAndVetNames()
             {
                 LoadVeterinarys();
                 return ColumnList(dtVeterinarys, (string)global::g.kk.bzkc());
             }
 
-            internal static string[] bbcw()
+            internal static string[] GetStaffs()
             {
                 LoadStaffs();
                 return ColumnList(dtStaffs, (string)global::g.kk.bzkd());
             }
 
-            internal static int bbcx()
+            internal static int GetCustNoDigit()
             {
                 return Conversions.ToInteger(OptionValue((string)global::g.kk.bzke()));
             }
 
-            internal static string[] bbcy()
+            internal static string[] GetHealthCenterNames()
             {
                 DataTable table = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_HEALTH_CENTER, ac.ConnectionString2))
@@ -170,47 +170,47 @@ namespace w
                 return ColumnList(table, (string)global::g.kk.bzkf());
             }
 
-            internal static PointF bbcz()
+            internal static PointF GetPrtPos_Pvnt()
             {
                 return PointValue((string)global::g.kk.bzkg(), (string)global::g.kk.bzkh());
             }
 
-            internal static int[] bbda()
+            internal static int[] GetPrtSetting_Vac()
             {
                 return GetPrtSetting((string)global::g.kk.bzki());
             }
 
-            internal static int[] bbdb()
+            internal static int[] GetPrtStyle_Filaria()
             {
                 return GetPrtSetting((string)global::g.kk.bzkj());
             }
 
-            internal static int[] bbdc()
+            internal static int[] GetPrtSetting_Kyoken()
             {
                 return GetPrtSetting((string)global::g.kk.bzkk());
             }
 
-            internal static int[] bbdd()
+            internal static int[] GetPrtSetting_FilaKensa()
             {
                 return GetPrtSetting((string)global::g.kk.bzkl());
             }
 
-            internal static string bbde()
+            internal static string GetPriventMonth()
             {
                 return OptionValue((string)global::g.kk.bzkm());
             }
 
-            internal static string bbdf()
+            internal static string GetCommentFilaKensa()
             {
                 return OptionValue((string)global::g.kk.bzkn());
             }
 
-            internal static int[] bbdg()
+            internal static int[] GetPrtSetting_NekoKensa()
             {
                 return GetPrtSetting((string)global::g.kk.bzko());
             }
 
-            internal static void bbdh()
+            internal static void LoadSpecAccntSettingFromDB()
             {
                 dtSpecAccntSetting_ = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_SETTING, ac.ConnectionString2))
@@ -219,7 +219,7 @@ namespace w
                 }
             }
 
-            internal static void bbdi()
+            internal static void LoadCreditCardFromDB()
             {
                 dtCreditCard_ = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_CREDITCARD, ac.ConnectionString2))
@@ -228,7 +228,7 @@ namespace w
                 }
             }
 
-            internal static void bbdj()
+            internal static void LoadSpecCoFromDB()
             {
                 dtSpecCo_ = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_PRT_SPEC_CO, ac.ConnectionString2))
@@ -237,7 +237,7 @@ namespace w
                 }
             }
 
-            internal static void bbdk()
+            internal static void LoadProvisoFromDB()
             {
                 dtProviso_ = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SPEC_ACCNT_PRT_PROVISO, ac.ConnectionString2))
@@ -250,102 +250,102 @@ namespace w
             {
                 if (dtSpecAccntSetting_ == null)
                 {
-                    bbdh();
+                    LoadSpecAccntSettingFromDB();
                 }
                 return Conversions.ToString(dtSpecAccntSetting_.Rows[0][column]);
             }
 
-            internal static bool bbdl()
+            internal static bool IsUseCreditCard()
             {
                 return Conversions.ToBoolean(SpecAccntValue((string)global::g.kk.bzkp()));
             }
 
-            internal static string[] bbdm()
+            internal static string[] GetCreditCardList()
             {
                 return ColumnList(dtCreditCard_, (string)global::g.kk.bzkq());
             }
 
-            internal static bool bbdn()
+            internal static bool IsUse_ByAtteingSpecDetail()
             {
                 return Conversions.ToBoolean(SpecAccntValue((string)global::g.kk.bzkr()));
             }
 
-            internal static string[] bbdo()
+            internal static string[] GetSpecSheetComments()
             {
                 return ColumnList(dtSpecCo_, (string)global::g.kk.bzks());
             }
 
-            internal static string[] bbdp()
+            internal static string[] GetProvisos()
             {
                 return ColumnList(dtProviso_, (string)global::g.kk.bzkt());
             }
 
-            internal static int bbdq()
+            internal static int GetSpecSheetFormat()
             {
                 return Conversions.ToInteger(SpecAccntValue((string)global::g.kk.bzku()));
             }
 
-            internal static string bbdr()
+            internal static string GetSpecSheetTitle()
             {
                 return SpecAccntValue((string)global::g.kk.bzkv());
             }
 
-            internal static bool bbds()
+            internal static bool IsCarryOver()
             {
                 return Conversions.ToBoolean(SpecAccntValue((string)global::g.kk.bzkw()));
             }
 
-            internal static string bbdt()
+            internal static string GetDepositTitle()
             {
                 return SpecAccntValue((string)global::g.kk.bzkx());
             }
 
-            internal static string bbdu()
+            internal static string GetUnpaidTitle()
             {
                 return SpecAccntValue((string)global::g.kk.bzky());
             }
 
-            internal static PointF bbdv()
+            internal static PointF GetPrintAjust_SpecAndReceiptA4()
             {
                 return new PointF(Conversions.ToSingle(SpecAccntValue((string)global::g.kk.bzkz())), Conversions.ToSingle(SpecAccntValue((string)global::g.kk.bzla())));
             }
 
-            internal static PointF bbdw()
+            internal static PointF GetPrintAjust_SpecAndReceiptB5B6()
             {
                 return new PointF(Conversions.ToSingle(SpecAccntValue((string)global::g.kk.bzlb())), Conversions.ToSingle(SpecAccntValue((string)global::g.kk.bzlc())));
             }
 
-            internal static TaxType bbdx()
+            internal static TaxType GetTaxType()
             {
                 return (TaxType)Conversions.ToInteger(OptionValue((string)global::g.kk.bzld()));
             }
 
-            internal static RoundTypeByInTax bbdy()
+            internal static RoundTypeByInTax GetRoundTypeByInTax()
             {
                 return (RoundTypeByInTax)Conversions.ToInteger(OptionValue((string)global::g.kk.bzle()));
             }
 
-            internal static RoundTypeByOutTax bbdz()
+            internal static RoundTypeByOutTax GetRoundTypeByOutTax()
             {
                 return (RoundTypeByOutTax)Conversions.ToInteger(OptionValue((string)global::g.kk.bzlf()));
             }
 
-            internal static int bbea()
+            internal static int GetDispTypeTotalPrice()
             {
                 return Conversions.ToInteger(OptionValue((string)global::g.kk.bzlg()));
             }
 
-            internal static decimal bbeb()
+            internal static decimal GetTaxRate()
             {
                 return Conversions.ToDecimal(OptionValue((string)global::g.kk.bzlh()));
             }
 
-            internal static ac.PasswordCheckMode υ(string fldname)
+            internal static ac.PasswordCheckMode GetPasswordCheckMode(string fldname)
             {
                 return (ac.PasswordCheckMode)Conversions.ToInteger(OptionValue(fldname));
             }
 
-            internal static void bbec()
+            internal static void LoadPetKind()
             {
                 dtPetKind = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_KIND, ac.ConnectionString2))
@@ -354,7 +354,7 @@ namespace w
                 }
             }
 
-            internal static void bbed()
+            internal static void LoadPetBreed()
             {
                 dtPetBreed = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_BREED, ac.ConnectionString2))
@@ -363,7 +363,7 @@ namespace w
                 }
             }
 
-            internal static void bbee()
+            internal static void LoadPetHairColor()
             {
                 dtPetHairColor = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_HAIR_COLOR, ac.ConnectionString2))
@@ -372,7 +372,7 @@ namespace w
                 }
             }
 
-            internal static void bbef()
+            internal static void LoadPetCharacter()
             {
                 dtPetChara = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_CHARACTER, ac.ConnectionString2))
@@ -381,7 +381,7 @@ namespace w
                 }
             }
 
-            internal static void bbeg()
+            internal static void LoadPetBuild()
             {
                 dtPetBuild = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_BUILD, ac.ConnectionString2))
@@ -390,7 +390,7 @@ namespace w
                 }
             }
 
-            internal static void bbeh()
+            internal static void LoadPetDietary()
             {
                 dtPetDietary = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_DIETARY, ac.ConnectionString2))
@@ -399,7 +399,7 @@ namespace w
                 }
             }
 
-            internal static void bbei()
+            internal static void LoadPetFeedlot()
             {
                 dtPetFeedlot = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_FEEDLOT, ac.ConnectionString2))
@@ -408,7 +408,7 @@ namespace w
                 }
             }
 
-            internal static void bbej()
+            internal static void LoadPetLikefood()
             {
                 dtPetLikefood = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_PET_LIKEFOOD, ac.ConnectionString2))
@@ -417,7 +417,7 @@ namespace w
                 }
             }
 
-            internal static void bbek()
+            internal static void LoadBloodEval()
             {
                 rrs = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_EVAL, ac.ConnectionString2))
@@ -426,7 +426,7 @@ namespace w
                 }
             }
 
-            internal static void bbel()
+            internal static void LoadBloodFinding()
             {
                 rrt = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_FINDING, ac.ConnectionString2))
@@ -435,62 +435,62 @@ namespace w
                 }
             }
 
-            internal static int bbem()
+            internal static int GetAdultDay()
             {
                 return Conversions.ToInteger(OptionValue((string)global::g.kk.bzli()));
             }
 
-            internal static int bben()
+            internal static int GetGeriatricAge()
             {
                 return Conversions.ToInteger(OptionValue((string)global::g.kk.bzlj()));
             }
 
-            internal static int[] bbeo()
+            internal static int[] GetPrtSetting_BloodExam()
             {
                 return GetPrtSetting((string)global::g.kk.bzlk());
             }
 
-            internal static Point bbep()
+            internal static Point GetOffset_PostCard_Postcode()
             {
                 return Point.Round(PointValue((string)global::g.kk.bzll(), (string)global::g.kk.bzlm()));
             }
 
-            internal static Point bbeq()
+            internal static Point GetOffset_PostCard_AddrName()
             {
                 return Point.Round(PointValue((string)global::g.kk.bzln(), (string)global::g.kk.bzlo()));
             }
 
-            internal static bool bber()
+            internal static bool IsShowDivideLine()
             {
                 return Conversions.ToBoolean(OptionValue((string)global::g.kk.bzlp()));
             }
 
-            internal static Point bbes()
+            internal static Point GetOffset_PostCard_Contents()
             {
                 return Point.Round(PointValue((string)global::g.kk.bzlq(), (string)global::g.kk.bzlr()));
             }
 
-            internal static bool bbet()
+            internal static bool IsShowClinicName_PostCard()
             {
                 return Conversions.ToBoolean(OptionValue((string)global::g.kk.bzls()));
             }
 
-            internal static Point bbeu()
+            internal static Point GetOffset_PostCard_ClinicLogo()
             {
                 return Point.Round(PointValue((string)global::g.kk.bzlt(), (string)global::g.kk.bzlu()));
             }
 
-            internal static bool bbev()
+            internal static bool IsShowPostpaid()
             {
                 return Conversions.ToBoolean(OptionValue((string)global::g.kk.bzlv()));
             }
 
-            internal static Image bbew()
+            internal static Image GetImgPostpaid()
             {
                 return EvviZo.My.Resources.Resources.ResourceManager.GetObject((string)global::g.kk.bzlw()) as Image;
             }
 
-            internal static void bbex()
+            internal static void LoadInsInfo()
             {
                 rru = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS, ac.ConnectionString2))
@@ -499,7 +499,7 @@ namespace w
                 }
             }
 
-            internal static void bbey()
+            internal static void LoadInsPlan()
             {
                 rrv = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS_PLAN, ac.ConnectionString2))
@@ -508,148 +508,148 @@ namespace w
                 }
             }
 
-            internal static DataTable bbez()
+            internal static DataTable GetInsInfoDataTable()
             {
                 if (rru == null)
                 {
-                    bbex();
+                    LoadInsInfo();
                 }
                 return rru;
             }
 
-            internal static DataTable bbfa()
+            internal static DataTable GetInsPlanDataTable()
             {
                 if (rrv == null)
                 {
-                    bbey();
+                    LoadInsPlan();
                 }
                 return rrv;
             }
 
-            internal static string bbfb()
+            internal static string GetInsClinicCode_Anicom()
             {
                 return OptionValue((string)global::g.kk.bzlx());
             }
 
-            internal static string bbfc()
+            internal static string GetInsClinicCode_IPet()
             {
                 return OptionValue((string)global::g.kk.bzly());
             }
 
-            internal static string bbfd()
+            internal static string GetInsClinicCode_PF()
             {
                 return OptionValue((string)global::g.kk.bzlz());
             }
 
-            internal static string bbfe()
+            internal static string GetIPetAttending()
             {
                 return OptionValue((string)global::g.kk.bzma());
             }
 
-            internal static string bbff()
+            internal static string GetEmailTo_Anicom()
             {
                 return OptionValue((string)global::g.kk.bzmb());
             }
 
-            internal static string bbfg()
+            internal static string GetEmailSubject_Anicom()
             {
                 return OptionValue((string)global::g.kk.bzmc());
             }
 
-            internal static string bbfh()
+            internal static string GetEmailBody_Anicom()
             {
                 return OptionValue((string)global::g.kk.bzmd());
             }
 
-            internal static string bbfi()
+            internal static string GetEmailCC_Anicom()
             {
                 return OptionValue((string)global::g.kk.bzme());
             }
 
-            internal static string bbfj()
+            internal static string GetEmailBCC_Anicom()
             {
                 return OptionValue((string)global::g.kk.bzmf());
             }
 
-            internal static string bbfk()
+            internal static string GetEmailTo_IPet()
             {
                 return OptionValue((string)global::g.kk.bzmg());
             }
 
-            internal static string bbfl()
+            internal static string GetEmailSubject_IPet()
             {
                 return OptionValue((string)global::g.kk.bzmh());
             }
 
-            internal static string bbfm()
+            internal static string GetEmailBody_IPet()
             {
                 return OptionValue((string)global::g.kk.bzmi());
             }
 
-            internal static string bbfn()
+            internal static string GetEmailCC_IPet()
             {
                 return OptionValue((string)global::g.kk.bzmj());
             }
 
-            internal static string bbfo()
+            internal static string GetEmailBCC_IPet()
             {
                 return OptionValue((string)global::g.kk.bzmk());
             }
 
-            internal static string bbfp()
+            internal static string GetEmailTo_PF()
             {
                 return OptionValue((string)global::g.kk.bzml());
             }
 
-            internal static string bbfq()
+            internal static string GetEmailSubject_PF()
             {
                 return OptionValue((string)global::g.kk.bzmm());
             }
 
-            internal static string bbfr()
+            internal static string GetEmailBody_PF()
             {
                 return OptionValue((string)global::g.kk.bzmn());
             }
 
-            internal static string bbfs()
+            internal static string GetEmailCC_PF()
             {
                 return OptionValue((string)global::g.kk.bzmo());
             }
 
-            internal static string bbft()
+            internal static string GetEmailBCC_PF()
             {
                 return OptionValue((string)global::g.kk.bzmp());
             }
 
-            internal static string bbhg(string plan_code)
+            internal static string GetInsClinicCodeFromPlancode(string plan_code)
             {
                 DataRow row = PlanRow(plan_code);
                 return (row == null) ? "" : Conversions.ToString(row[(string)global::g.kk.bzmq()]);
             }
 
-            internal static int bbhh(string plan_code)
+            internal static int GetInsCoverageRage(string plan_code)
             {
                 DataRow row = PlanRow(plan_code);
                 return (row == null) ? 0 : Conversions.ToInteger(row[(string)global::g.kk.bzmr()]);
             }
 
-            internal static bool bbhi(string plan_code)
+            internal static bool IsUseInsWebApproval(string plan_code)
             {
                 DataRow row = PlanRow(plan_code);
                 return row != null && Conversions.ToBoolean(row[ac.COL_WEB_APP]);
             }
 
-            internal static bool υ(ac.InsuranceType ins_type)
+            internal static bool IsUseInsWebApproval(ac.InsuranceType ins_type)
             {
                 if (rru == null)
                 {
-                    bbex();
+                    LoadInsInfo();
                 }
                 DataRow[] rows = rru.Select(ac.COL_INS_ID + " = " + Conversions.ToString((int)ins_type));
                 return rows.Length > 0 && Conversions.ToBoolean(rows[0][ac.COL_WEB_APP]);
             }
 
-            internal static int υ(string plan_code, int outpatient_count, int inpatient_count, int op_count)
+            internal static int GetInsPaymentMaxByDay(string plan_code, int outpatient_count, int inpatient_count, int op_count)
             {
                 DataRow row = PlanRow(plan_code);
                 if (row == null)
@@ -660,23 +660,23 @@ namespace w
                 return Conversions.ToInteger(row[(string)global::g.kk.bzms()]) * Math.Max(count, 1);
             }
 
-            internal static string bbhl(ac.InsuranceType ins_type)
+            internal static string GetInsOnlineClameUrlPre(ac.InsuranceType ins_type)
             {
                 if (rru == null)
                 {
-                    bbex();
+                    LoadInsInfo();
                 }
                 DataRow[] rows = rru.Select(ac.COL_INS_ID + " = " + Conversions.ToString((int)ins_type));
                 return (rows.Length > 0) ? Conversions.ToString(rows[0][(string)global::g.kk.bzmt()]) : "";
             }
 
-            internal static string bbhj(string plan_code)
+            internal static string GetInsIdFromPlanCode(string plan_code)
             {
                 DataRow row = PlanRow(plan_code);
                 return (row == null) ? "" : Conversions.ToString(row[ac.COL_INS_ID]);
             }
 
-            internal static string bbhk(string plan_code)
+            internal static string GetInsRyokinNoFromPlanCode(string plan_code)
             {
                 DataRow row = PlanRow(plan_code);
                 return (row == null) ? "" : Conversions.ToString(row[(string)global::g.kk.bzmu()]);

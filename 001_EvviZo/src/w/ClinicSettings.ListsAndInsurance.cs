@@ -122,7 +122,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadBloodEval()
         {
-            ClinicSettings.ё.bbek();
+            ClinicSettings.ё.LoadBloodEval();
         }
 
         /// <summary>
@@ -131,7 +131,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadBloodFinding()
         {
-            ClinicSettings.ё.bbel();
+            ClinicSettings.ё.LoadBloodFinding();
         }
 
         /// <summary>
@@ -171,7 +171,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetAdultDay()
         {
-            return ClinicSettings.ё.bbem();
+            return ClinicSettings.ё.GetAdultDay();
         }
 
 
@@ -182,7 +182,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetGeriatricAge()
         {
-            return ClinicSettings.ё.bben();
+            return ClinicSettings.ё.GetGeriatricAge();
         }
 
         /// <summary>
@@ -192,7 +192,7 @@ namespace w
         /// <remarks></remarks>
         public static int[] GetPrtSetting_BloodExam()
         {
-            return ClinicSettings.ё.bbeo();
+            return ClinicSettings.ё.GetPrtSetting_BloodExam();
         }
 
         /// <summary>
@@ -212,7 +212,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_Postcode()
         {
-            return ClinicSettings.ё.bbep();
+            return ClinicSettings.ё.GetOffset_PostCard_Postcode();
         }
 
         /// <summary>
@@ -222,7 +222,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_AddrName()
         {
-            return ClinicSettings.ё.bbeq();
+            return ClinicSettings.ё.GetOffset_PostCard_AddrName();
         }
 
         /// <summary>
@@ -232,7 +232,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowDivideLine()
         {
-            return ClinicSettings.ё.bber();
+            return ClinicSettings.ё.IsShowDivideLine();
         }
 
         /// <summary>
@@ -242,7 +242,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_Contents()
         {
-            return ClinicSettings.ё.bbes();
+            return ClinicSettings.ё.GetOffset_PostCard_Contents();
         }
 
         /// <summary>
@@ -252,7 +252,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowClinicName_PostCard()
         {
-            return ClinicSettings.ё.bbet();
+            return ClinicSettings.ё.IsShowClinicName_PostCard();
         }
 
         /// <summary>
@@ -262,7 +262,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_ClinicLogo()
         {
-            return ClinicSettings.ё.bbeu();
+            return ClinicSettings.ё.GetOffset_PostCard_ClinicLogo();
         }
 
         /// <summary>
@@ -272,7 +272,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowPostpaid()
         {
-            return ClinicSettings.ё.bbev();
+            return ClinicSettings.ё.IsShowPostpaid();
         }
 
         /// <summary>
@@ -282,7 +282,7 @@ namespace w
         /// <remarks></remarks>
         public static Image GetImgPostpaid()
         {
-            return ClinicSettings.ё.bbew();
+            return ClinicSettings.ё.GetImgPostpaid();
         }
 
         /// <summary>
@@ -291,7 +291,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadInsInfo()
         {
-            ClinicSettings.ё.bbex();
+            ClinicSettings.ё.LoadInsInfo();
         }
 
         /// <summary>
@@ -300,7 +300,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadInsPlan()
         {
-            ClinicSettings.ё.bbey();
+            ClinicSettings.ё.LoadInsPlan();
         }
 
         /// <summary>
@@ -310,7 +310,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetInsInfoDataTable()
         {
-            return ClinicSettings.ё.bbez();
+            return ClinicSettings.ё.GetInsInfoDataTable();
         }
 
         /// <summary>
@@ -320,7 +320,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetInsPlanDataTable()
         {
-            return ClinicSettings.ё.bbfa();
+            return ClinicSettings.ё.GetInsPlanDataTable();
         }
 
         /// <summary>
@@ -331,7 +331,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsClinicCodeFromPlancode(string plan_code)
         {
-            return ClinicSettings.ё.bbhg(plan_code);
+            return ClinicSettings.ё.GetInsClinicCodeFromPlancode(plan_code);
         }
 
         /// <summary>
@@ -342,7 +342,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetInsCoverageRage(string plan_code)
         {
-            return ClinicSettings.ё.bbhh(plan_code);
+            return ClinicSettings.ё.GetInsCoverageRage(plan_code);
         }
 
         /// <summary>
@@ -353,7 +353,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseInsWebApproval(string plan_code)
         {
-            return ClinicSettings.ё.bbhi(plan_code);
+            return ClinicSettings.ё.IsUseInsWebApproval(plan_code);
         }
 
         /// <summary>
@@ -364,7 +364,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseInsWebApproval(ac.InsuranceType ins_type)
         {
-            return ClinicSettings.ё.υ(ins_type);
+            return ClinicSettings.ё.IsUseInsWebApproval(ins_type);
         }
 
         /// <summary>
@@ -479,7 +479,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsClinicCode_Anicom()
         {
-            return ClinicSettings.ё.bbfb();
+            return ClinicSettings.ё.GetInsClinicCode_Anicom();
         }
 
         /// <summary>
@@ -488,7 +488,7 @@ namespace w
         /// <returns>アイペット医療施設コード</returns>
         public static string GetInsClinicCode_IPet()
         {
-            return ClinicSettings.ё.bbfc();
+            return ClinicSettings.ё.GetInsClinicCode_IPet();
         }
 
         /// <summary>
@@ -497,7 +497,7 @@ namespace w
         /// <returns></returns>
         public static string GetInsClinicCode_PF()
         {
-            return ClinicSettings.ё.bbfd();
+            return ClinicSettings.ё.GetInsClinicCode_PF();
         }
 
         /// <summary>
@@ -506,7 +506,7 @@ namespace w
         /// <returns>病院担当者情報</returns>
         public static string GetIPetAttending()
         {
-            return ClinicSettings.ё.bbfe();
+            return ClinicSettings.ё.GetIPetAttending();
         }
 
         /// <summary>
@@ -516,7 +516,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_Anicom()
         {
-            return ClinicSettings.ё.bbff();
+            return ClinicSettings.ё.GetEmailTo_Anicom();
         }
 
         /// <summary>
@@ -526,7 +526,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_Anicom()
         {
-            return ClinicSettings.ё.bbfg();
+            return ClinicSettings.ё.GetEmailSubject_Anicom();
         }
 
         /// <summary>
@@ -536,7 +536,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_Anicom()
         {
-            return ClinicSettings.ё.bbfh();
+            return ClinicSettings.ё.GetEmailBody_Anicom();
         }
 
         /// <summary>
@@ -576,7 +576,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_Anicom()
         {
-            return ClinicSettings.ё.bbfi();
+            return ClinicSettings.ё.GetEmailCC_Anicom();
         }
 
         /// <summary>
@@ -586,7 +586,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_Anicom()
         {
-            return ClinicSettings.ё.bbfj();
+            return ClinicSettings.ё.GetEmailBCC_Anicom();
         }
 
         /// <summary>
@@ -596,7 +596,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_IPet()
         {
-            return ClinicSettings.ё.bbfk();
+            return ClinicSettings.ё.GetEmailTo_IPet();
         }
 
         /// <summary>
@@ -606,7 +606,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_IPet()
         {
-            return ClinicSettings.ё.bbfl();
+            return ClinicSettings.ё.GetEmailSubject_IPet();
         }
 
         /// <summary>
@@ -616,7 +616,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_IPet()
         {
-            return ClinicSettings.ё.bbfm();
+            return ClinicSettings.ё.GetEmailBody_IPet();
         }
 
         /// <summary>
@@ -626,7 +626,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_IPet()
         {
-            return ClinicSettings.ё.bbfn();
+            return ClinicSettings.ё.GetEmailCC_IPet();
         }
 
         /// <summary>
@@ -636,7 +636,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_IPet()
         {
-            return ClinicSettings.ё.bbfo();
+            return ClinicSettings.ё.GetEmailBCC_IPet();
         }
 
         /// <summary>
@@ -646,7 +646,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_PF()
         {
-            return ClinicSettings.ё.bbfp();
+            return ClinicSettings.ё.GetEmailTo_PF();
         }
 
         /// <summary>
@@ -656,7 +656,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_PF()
         {
-            return ClinicSettings.ё.bbfq();
+            return ClinicSettings.ё.GetEmailSubject_PF();
         }
 
         /// <summary>
@@ -666,7 +666,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_PF()
         {
-            return ClinicSettings.ё.bbfr();
+            return ClinicSettings.ё.GetEmailBody_PF();
         }
 
         /// <summary>
@@ -704,7 +704,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_PF()
         {
-            return ClinicSettings.ё.bbfs();
+            return ClinicSettings.ё.GetEmailCC_PF();
         }
 
         /// <summary>
@@ -714,7 +714,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_PF()
         {
-            return ClinicSettings.ё.bbft();
+            return ClinicSettings.ё.GetEmailBCC_PF();
         }
 
         /// <summary>
@@ -727,7 +727,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetInsPaymentMaxByDay(string plan_code, int outpatient_count, int inpatient_count, int op_count)
         {
-            return ClinicSettings.ё.υ(plan_code, outpatient_count, inpatient_count, op_count);
+            return ClinicSettings.ё.GetInsPaymentMaxByDay(plan_code, outpatient_count, inpatient_count, op_count);
         }
 
         /// <summary>
@@ -737,7 +737,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsOnlineClameUrlPre(ac.InsuranceType ins_type)
         {
-            return ClinicSettings.ё.bbhl(ins_type);
+            return ClinicSettings.ё.GetInsOnlineClameUrlPre(ins_type);
         }
 
         /// <summary>
@@ -748,7 +748,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsIdFromPlanCode(string plan_code)
         {
-            return ClinicSettings.ё.bbhj(plan_code);
+            return ClinicSettings.ё.GetInsIdFromPlanCode(plan_code);
         }
 
         /// <summary>
@@ -759,7 +759,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsRyokinNoFromPlanCode(string plan_code)
         {
-            return ClinicSettings.ё.bbhk(plan_code);
+            return ClinicSettings.ё.GetInsRyokinNoFromPlanCode(plan_code);
         }
 
         /// <summary>

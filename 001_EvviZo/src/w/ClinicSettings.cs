@@ -179,15 +179,15 @@ namespace w
 
         // クリニック情報テーブルの読み込み
         public static void LoadClinicDataFromDB() {
-            ё.υ();
+            ё.LoadClinicDataFromDB();
         }
         // 獣医師情報の取得　（氏名　＋　職名）
         public static string GetDirector() {
-            return ё.bbcl();
+            return ё.GetDirector();
         }
         // 獣医師情報の取得　（獣医師名　＋　イニシャル）
         public static string _GetDirectorAndInitiral() {
-            return ё.bbcm();
+            return ё._GetDirectorAndInitiral();
         }
         // クリニック名１
         internal static string GetClinicName1() {
@@ -214,36 +214,36 @@ namespace w
 
         // クリニック名２（代表者）
         public static string GetClinicName() {
-            return ё.bbcn();
+            return ё.GetClinicName();
         }
         // 郵便番号
         public static string GetClinicPostCode() {
-            return ё.bbco();
+            return ё.GetClinicPostCode();
         }
         // 住所
         public static string GetClinicAddress(bool is_specsheet_addr = false) {
-            return ё.υ(is_specsheet_addr);
+            return ё.GetClinicAddress(is_specsheet_addr);
         }
 
         // 電話番号
         public static string GetClinicTel() {
-            return ё.bbcp();
+            return ё.GetClinicTel();
         }
         // ロゴ
         public static System.Drawing.Image GetClinicLogo() {
-            return ё.bbcq();
+            return ё.GetClinicLogo();
         }
         // 振込銀行情報の取得
         public static string GetBankName() {
-            return ё.bbcr();
+            return ё.GetBankName();
         }
         // 振込口座番号
         public static string GetBankAccountNo() {
-            return ё.bbcs();
+            return ё.GetBankAccountNo();
         }
         // 振込口座名義
         public static string GetBankAccountName() {
-            return ё.bbct();
+            return ё.GetBankAccountName();
         }
 
 
@@ -263,7 +263,7 @@ namespace w
         }
         // 実行医師情報の取得
         public static string[] GetVeterinarys() {
-            return ё.bbcu();
+            return ё.GetVeterinarys();
         }
 
         // 獣医師情報の取得  （氏名　＋　職名）
@@ -284,7 +284,7 @@ namespace w
 
         // 獣医師情報の取得　（獣医師名　＋　イニシャル）
         public static string[] GetNickNameAndVetNames() {
-            return ё.bbcv();
+            return ё.GetNickNameAndVetNames();
         }
 
         // 職員マスタの読み込み
@@ -298,7 +298,7 @@ namespace w
 
         // 職員情報の取得
         public static string[] GetStaffs() {
-            return ё.bbcw();
+            return ё.GetStaffs();
         }
 
         // 分け記号使用の有無
@@ -409,7 +409,7 @@ namespace w
 
         // 顧客No桁数の取得
         public static int GetCustNoDigit() {
-            return ё.bbcx();
+            return ё.GetCustNoDigit();
         }
 
         // 重複登録制限の取得
@@ -598,39 +598,39 @@ namespace w
         }
 
         public static string[] GetHealthCenterNames() {
-            return ё.bbcy();
+            return ё.GetHealthCenterNames();
         }
 
         public static PointF GetPrtPos_Pvnt() {
-            return ё.bbcz();
+            return ё.GetPrtPos_Pvnt();
         }
 
         public static int[] GetPrtSetting_Vac() {
-            return ё.bbda();
+            return ё.GetPrtSetting_Vac();
         }
 
         public static int[] GetPrtStyle_Filaria() {
-            return ё.bbdb();
+            return ё.GetPrtStyle_Filaria();
         }
 
         public static int[] GetPrtSetting_Kyoken() {
-            return ё.bbdc();
+            return ё.GetPrtSetting_Kyoken();
         }
 
         public static int[] GetPrtSetting_FilaKensa() {
-            return ё.bbdd();
+            return ё.GetPrtSetting_FilaKensa();
         }
 
         public static string GetPriventMonth() {
-            return ё.bbde();
+            return ё.GetPriventMonth();
         }
 
         public static string GetCommentFilaKensa() {
-            return ё.bbdf();
+            return ё.GetCommentFilaKensa();
         }
 
         public static int[] GetPrtSetting_NekoKensa() {
-            return ё.bbdg();
+            return ё.GetPrtSetting_NekoKensa();
         }
 
         internal static List<string> GetLabelList() {
@@ -654,37 +654,37 @@ namespace w
 
         // 特定動物経過アカウント設定テーブルの読み込み
         public static void LoadSpecAccntSettingFromDB() {
-            ё.bbdh();
+            ё.LoadSpecAccntSettingFromDB();
         }
 
         // クレジット使用テーブルの読み込み
         public static void LoadCreditCardFromDB() {
-            ё.bbdi();
+            ё.LoadCreditCardFromDB();
         }
 
         // 特定動物経過備考テーブルの読み込み
         public static void LoadSpecCoFromDB() {
-            ё.bbdj();
+            ё.LoadSpecCoFromDB();
         }
 
         // 特定動物経過但し書きテーブルの読み込み
         public static void LoadProvisoFromDB() {
-            ё.bbdk();
+            ё.LoadProvisoFromDB();
         }
 
         // クレジット使用するか
         public static bool IsUseCreditCard() {
-            return ё.bbdl();
+            return ё.IsUseCreditCard();
         }
 
         // クレジット使用リストの取得
         public static string[] GetCreditCardList() {
-            return ё.bbdm();
+            return ё.GetCreditCardList();
         }
 
         // 特定動物経過のアカウント取得方式
         public static bool IsUse_ByAtteingSpecDetail() {
-            return ё.bbdn();
+            return ё.IsUse_ByAtteingSpecDetail();
         }
 
         // 特定動物経過のアカウント表示設定
@@ -701,7 +701,7 @@ namespace w
 
         // 特定動物経過のレポート　備考の項目を取得する
         public static string[] GetSpecSheetComments() {
-            return ё.bbdo();
+            return ё.GetSpecSheetComments();
         }
         // 特定動物経過のレポート　備考を取得する
         internal static string GetSpecSheetComment(int x) {
@@ -720,36 +720,36 @@ namespace w
         }
 
         public static string[] GetProvisos() {
-            return ё.bbdp();
+            return ё.GetProvisos();
         }
 
         public static int GetSpecSheetFormat() {
-            return ё.bbdq();
+            return ё.GetSpecSheetFormat();
         }
 
         public static string GetSpecSheetTitle() {
-            return ё.bbdr();
+            return ё.GetSpecSheetTitle();
         }
 
         public static bool IsCarryOver() {
-            return ё.bbds();
+            return ё.IsCarryOver();
         }
 
         public static string GetDepositTitle() {
-            return ё.bbdt();
+            return ё.GetDepositTitle();
         }
 
         public static string GetUnpaidTitle() {
-            return ё.bbdu();
+            return ё.GetUnpaidTitle();
         }
 
 
         public static PointF GetPrintAjust_SpecAndReceiptA4() {
-            return ё.bbdv();
+            return ё.GetPrintAjust_SpecAndReceiptA4();
         }
 
         public static PointF GetPrintAjust_SpecAndReceiptB5B6() {
-            return ё.bbdw();
+            return ё.GetPrintAjust_SpecAndReceiptB5B6();
         }
 
         // 療院分類マスタの読み込み
@@ -858,67 +858,67 @@ namespace w
         }
 
         public static TaxType GetTaxType() {
-            return ё.bbdx();
+            return ё.GetTaxType();
         }
 
         public static RoundTypeByInTax GetRoundTypeByInTax() {
-            return ё.bbdy();
+            return ё.GetRoundTypeByInTax();
         }
 
         public static RoundTypeByOutTax GetRoundTypeByOutTax() {
-            return ё.bbdz();
+            return ё.GetRoundTypeByOutTax();
         }
 
         public static int GetDispTypeTotalPrice() {
-            return ё.bbea();
+            return ё.GetDispTypeTotalPrice();
         }
 
         public static decimal GetTaxRate() {
-            return ё.bbeb();
+            return ё.GetTaxRate();
         }
 
         public static ac.PasswordCheckMode GetPasswordCheckMode(string fldname) {
-            return ё.υ(fldname);
+            return ё.GetPasswordCheckMode(fldname);
         }
 
         // 動物種類マスタの読み込み
         public static void LoadPetKind() {
-            ё.bbec();
+            ё.LoadPetKind();
         }
 
         // 動物品種マスタの読み込み
         public static void LoadPetBreed() {
-            ё.bbed();
+            ё.LoadPetBreed();
         }
 
         // 動物毛色マスタの読み込み
         public static void LoadPetHairColor() {
-            ё.bbee();
+            ё.LoadPetHairColor();
         }
 
         // 動物性格マスタの読み込み
         public static void LoadPetCharacter() {
-            ё.bbef();
+            ё.LoadPetCharacter();
         }
 
         // 動物体格マスタの読み込み
         public static void LoadPetBuild() {
-            ё.bbeg();
+            ё.LoadPetBuild();
         }
 
         // 動物食性マスタの読み込み
         public static void LoadPetDietary() {
-            ё.bbeh();
+            ё.LoadPetDietary();
         }
 
         // 動物飼育区分マスタの読み込み
         public static void LoadPetFeedlot() {
-            ё.bbei();
+            ё.LoadPetFeedlot();
         }
 
         // 動物好物マスタの読み込み
         public static void LoadPetLikefood() {
-            ё.bbej();
+            ё.LoadPetLikefood();
         }
 
         // ペット種類（犬・猫など）のマスタ値
