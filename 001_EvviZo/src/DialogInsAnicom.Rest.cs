@@ -1253,7 +1253,7 @@ namespace EvviZo
 			Application.Idle += new EventHandler(on_application_idle);
 			proc = new Process();
 			proc.StartInfo.FileName = path;
-			proc.StartInfo.Arguments = (string)kk.xua() + url + spec_ins.code + (string)kk.aatr() + spec_ins.ins_no + (string)kk.aatr() + global::w.ac.G + (string)kk.aatr() + Conversions.ToString(global::w.ClinicSettings.xjl()) + (string)kk.xua();
+			proc.StartInfo.Arguments = (string)kk.xua() + url + spec_ins.code + (string)kk.aatr() + spec_ins.ins_no + (string)kk.aatr() + global::w.ac.G + (string)kk.aatr() + Conversions.ToString(global::w.ClinicSettings.GetWebConnectorTimeLimit()) + (string)kk.xua();
 			proc.Start();
 			proc.WaitForExit();
 			proc.Close();

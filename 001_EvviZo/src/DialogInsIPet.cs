@@ -1297,7 +1297,7 @@ namespace EvviZo
                 // argument string with fixed separators. The connector writes its result to the
                 // file named here, and ChangeApprovalNO later reads that file from the program
                 // folder.
-                p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ClinicSettings.xjl()) + (string)global::g.kk.xua();
+                p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ClinicSettings.GetWebConnectorTimeLimit()) + (string)global::g.kk.xua();
                 p.Start();
                 // Blocks the UI thread until the connector exits. There is no timeout, so a hung
                 // tool freezes the dialog.
@@ -1616,7 +1616,7 @@ namespace EvviZo
                     // with different values, so the connector receives the row's data in those
                     // positions.
                     var xm = urlWithSlash + (string)global::g.kk.awyu() + string.Format((string)global::g.kk.awyv(), (string)global::g.kk.zaf(), char_set, global::w.ac.ua, clinic_code, global::w.ClinicSettings.GetClinicTel().Replace((string)global::g.kk.yif(), ""), lastOnlineCode, url.Replace((string)global::g.kk.xpw(), ""), InsNoForSearch().Replace((string)global::g.kk.xpw(), ""), row_value);
-                    p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ClinicSettings.xjl()) + (string)global::g.kk.xua();
+                    p.StartInfo.Arguments = (string)global::g.kk.xua() + (string)global::g.kk.zag() + (string)global::g.kk.aatr() + xm + (string)global::g.kk.aatr() + global::w.ac.H + (string)global::g.kk.aatr() + Conversions.ToString(global::w.ClinicSettings.GetWebConnectorTimeLimit()) + (string)global::g.kk.xua();
 
                     p.Start();
                     p.WaitForExit();

@@ -180,7 +180,7 @@ namespace EvviZo
 		/// </summary>
 		private void SetFooterFields(C1Report c1Report, DataRow dr)
 		{
-			Color color = ClinicSettings.xiv();
+			Color color = ClinicSettings.GetEstimateHighlightColor();
             Section footer = c1Report.Sections.Footer;
 
             decimal d = Conversions.ToDecimal(dr[(string)global::g.kk.zbf()]);
@@ -283,7 +283,7 @@ namespace EvviZo
                     ClearField(footer.Fields[(string)global::g.kk.almy()]);
                 }
                 string strCode = Conversions.ToString(dr[(string)global::g.kk.avfu()]);
-                string text2 = ClinicSettings.y(strCode);
+                string text2 = ClinicSettings.GetInsCorpName(strCode);
                 int num3 = Conversions.ToInteger(dr[(string)global::g.kk.avfv()]);
                 int num4 = Conversions.ToInteger(dr[(string)global::g.kk.avfw()]);
                 int num5 = Conversions.ToInteger(dr[(string)global::g.kk.avfx()]);
@@ -460,7 +460,7 @@ namespace EvviZo
 		private string GetDetailOnPrintScript()
 		{
 			string text = "";
-			Color color = ClinicSettings.xiv();
+			Color color = ClinicSettings.GetEstimateHighlightColor();
             // The highlight colour is put into the print script as an R, G, B literal, so the
             // script has to be rebuilt if that colour changes at run time.
             string text2 = global::g.kk.armu() + Conversions.ToString(color.R) + global::g.kk.zae() + Conversions.ToString(color.G) + global::g.kk.zae() + Conversions.ToString(color.B) + global::g.kk.ycw();

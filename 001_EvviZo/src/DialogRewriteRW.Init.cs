@@ -727,7 +727,7 @@ namespace EvviZo
 		// 印刷の種類（設定）
 		private void CheckItem()
 		{
-			this.sPRM_NAME = ClinicSettings.xjb();
+			this.sPRM_NAME = ClinicSettings.GetRewritePrintInfo();
 		}
 
 		private void set_show_pannel(bool visible)

@@ -217,14 +217,14 @@ namespace EvviZo
 		}
 
 		/// <summary>
-		/// Builds the chip number text. When ClinicSettings.xjt() is true, a non-empty second part is appended
+		/// Builds the chip number text. When ClinicSettings.IsChipNoTwoParts() is true, a non-empty second part is appended
 		/// after a separator. Then a substitution list is applied.
 		/// </summary>
 		private string ChipNoFormat()
 		{
 			string ChipNo = "";
 
-			if (ClinicSettings.xjt())
+			if (ClinicSettings.IsChipNoTwoParts())
 			{
 				string upperChipNo = prm_sSYSConfig.x;
 				string lowerChipNo = "";
@@ -244,11 +244,11 @@ namespace EvviZo
 				ChipNo = prm_sSYSConfig.x;
 			}
 
-			string aft_bef = ClinicSettings.xjd();
+			string aft_bef = ClinicSettings.GetRewriteNameReplace();
 
 
 
-			// The list from ClinicSettings.xjd() is comma separated. Each entry gives the character to find as
+			// The list from ClinicSettings.GetRewriteNameReplace() is comma separated. Each entry gives the character to find as
 			// its first character and its replacement as its second, and any further characters
 			// are ignored.
 			string[] strBefAft = aft_bef.Split(',');
@@ -461,14 +461,14 @@ namespace EvviZo
 			byte[] RSP = new byte[3];
 			bool blnError = false;
 
-			// The flag is cleared before ClinicSettings.xju() and the open call. As a result, the port is
+			// The flag is cleared before ClinicSettings.SetRewriteComPara() and the open call. As a result, the port is
 			// always opened here, even if it was active before.
 			RewriteCard.sBln_DLLActiveFlag = false;
 			lbl_cleaning_status.Text = (string)kk.auqt();
 			lbl_cleaning_status.Update();
 			w.EtcFunction.Sleep(500L);
 
-			ClinicSettings.xju();
+			ClinicSettings.SetRewriteComPara();
 
 			int intRet;
 			if (!RewriteCard.sBln_DLLActiveFlag)

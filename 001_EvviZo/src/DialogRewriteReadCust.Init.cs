@@ -156,7 +156,7 @@ namespace EvviZo
             this.lbl_msg.Text = "カードを入れてください。";
             global::w.RewriteCard.sBln_RWInitFlag = false;
             global::w.RewriteCard.sBln_RWCancel = false;
-            global::w.ClinicSettings.xju();
+            global::w.ClinicSettings.SetRewriteComPara();
             int ret = global::w.RewriteCard.setInitReWriteABS();
             if (!global::w.RewriteCard.sBln_RWInitFlag)
             {

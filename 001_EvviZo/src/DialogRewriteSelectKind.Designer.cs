@@ -179,7 +179,7 @@ public partial class DialogRewriteSelectKind : Form
       Application.DoEvents();
       global::w.RewriteCard.sBln_RWInitFlag = false;
       global::w.RewriteCard.sBln_RWCancel = false;
-      global::w.ClinicSettings.xju();
+      global::w.ClinicSettings.SetRewriteComPara();
       Cursor = Cursors.WaitCursor;
       switch (sBtnClickedKind)
       {
@@ -190,7 +190,7 @@ public partial class DialogRewriteSelectKind : Form
          }
          case var value2 when value2 == GlobalState.kk.alqy():
          {
-            switch (global::w.ClinicSettings.rtf())
+            switch (global::w.ClinicSettings.GetRewriteWhiteCardKind())
             {
                case 0:
                {

@@ -435,8 +435,8 @@ namespace EvviZo
 			result.page_no = pageNo;
 			result.ins_plancode = kub.O;
 			result.is_use = false;
-			result.ins_corpname = global::w.ClinicSettings.y(kub.O);
-			result.ins_planname = global::w.ClinicSettings.rsy(kub.O);
+			result.ins_corpname = global::w.ClinicSettings.GetInsCorpName(kub.O);
+			result.ins_planname = global::w.ClinicSettings.GetInsPlanName(kub.O);
 			result.approval_no = "";
 			result.approval_dtime = "";
 			result.coverage_rate = global::w.ClinicSettings.GetInsCoverageRage(kub.O);

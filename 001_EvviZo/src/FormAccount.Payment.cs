@@ -705,7 +705,7 @@ namespace EvviZo
 
         private void sReceiptAdjust(ref C1.C1Report.C1Report rpt)
         {
-            Color CLR_Sansyou = w.ClinicSettings.xja();
+            Color CLR_Sansyou = w.ClinicSettings.GetHighlightColor();
             var fields = rpt.Fields;
             fields[(string)g.kk.almn()].Visible = false;
             fields[(string)g.kk.almo()].Visible = false;

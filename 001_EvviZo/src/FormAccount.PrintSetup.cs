@@ -20,7 +20,7 @@ namespace EvviZo
 
         private void SetAmountFields(ref C1Report report, w.SpecSheetData account)
         {
-            Color highlight = ClinicSettings.xja();
+            Color highlight = ClinicSettings.GetHighlightColor();
             C1.C1Report.FieldCollection fields = report.Fields;
             fields[(string)kk.almn()].Visible = false;
             fields[(string)kk.almo()].Visible = false;
@@ -76,7 +76,7 @@ namespace EvviZo
         private void SetDetailScript(C1Report report, bool withExtra)
         {
             string text = "";
-            Color foreColor = ClinicSettings.xja();
+            Color foreColor = ClinicSettings.GetHighlightColor();
             string text2 = text;
             string text3 = (string)kk.armv();
             string[] array = new string[7];
@@ -121,7 +121,7 @@ namespace EvviZo
         private void SetSimpleDetailScript(C1Report report)
         {
             string text = "";
-            Color foreColor = ClinicSettings.xja();
+            Color foreColor = ClinicSettings.GetHighlightColor();
             string text2 = text;
             string text3 = (string)kk.arqs();
             string[] array = new string[7];

@@ -219,14 +219,14 @@ namespace EvviZo
 
         /// <summary>
         /// Builds one script string that sets the color, text and alignment of every label field.
-        /// All labels share the color from cls_Glb.xja(). The first group targets page section 0
+        /// All labels share the color from cls_Glb.GetHighlightColor(). The first group targets page section 0
         /// and the second targets section kvo.
         /// </summary>
         private void SetLabelScript(C1Report oRpt)
         {
             string IrohaSetting = "";
 
-            Color cl = cls_Glb.xja();
+            Color cl = cls_Glb.GetHighlightColor();
             // The color is written as "&H00" followed by the R, G and B channels as two-digit
             // hexadecimal numbers in that order.
             string dr = "&H00" + cl.R.ToString("X2")

@@ -7,7 +7,7 @@ namespace EvviZo
 	{
 		private void SetupReportTotalFields(ref C1.C1Report.C1Report report)
 		{
-			System.Drawing.Color highlightColor = global::w.ClinicSettings.xja();
+			System.Drawing.Color highlightColor = global::w.ClinicSettings.GetHighlightColor();
 			C1.C1Report.FieldCollection fields = report.Fields;
 			fields[(string)global::g.kk.almn()].Visible = true;
 			fields[(string)global::g.kk.almo()].Visible = true;
@@ -52,7 +52,7 @@ namespace EvviZo
 		}
 		private void SetupReportReceiptFields(ref C1.C1Report.C1Report report)
 		{
-			System.Drawing.Color highlightColor = global::w.ClinicSettings.xja();
+			System.Drawing.Color highlightColor = global::w.ClinicSettings.GetHighlightColor();
 			C1.C1Report.FieldCollection fields = report.Fields;
 			fields[(string)global::g.kk.almn()].Visible = false;
 			fields[(string)global::g.kk.almo()].Visible = false;

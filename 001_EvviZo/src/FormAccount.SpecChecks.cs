@@ -387,7 +387,7 @@ namespace EvviZo
 					result = false;
 					break;
 				default:
-					if (global::w.ClinicSettings.xjs() && !global::w.ClinicSettings.xka())
+					if (global::w.ClinicSettings.IsUseCardReaderF4() && !global::w.ClinicSettings.xka())
 					{
 						result = false;
 					}
@@ -637,7 +637,7 @@ namespace EvviZo
 		/// <param name="account">???</param>
 		private void a(C1.C1Report.C1Report report, w.SpecSheetData account)
 		{
-			Color RedColor = global::w.ClinicSettings.xja();
+			Color RedColor = global::w.ClinicSettings.GetHighlightColor();
 			C1.C1Report.FieldCollection tmp = report.Fields;
 			tmp[(string)ks.almn()].Visible = false;
 			tmp[(string)ks.almo()].Visible = false;
@@ -702,7 +702,7 @@ namespace EvviZo
 		/// <param name="account">???</param>
 		private void a(ref C1.C1Report.C1Report report, w.SpecSheetData account)
 		{
-			Color RedColor = global::w.ClinicSettings.xja();
+			Color RedColor = global::w.ClinicSettings.GetHighlightColor();
 			C1.C1Report.FieldCollection tmp = report.Fields;
 			//????
 			tmp[(string)ks.almn()].Visible = true;

@@ -933,11 +933,11 @@ namespace EvviZo
 
 		private void wsg()
 		{
-			global::w.ClinicSettings.xkw();
-			bool rsw = global::w.ClinicSettings.rsw;
+			global::w.ClinicSettings.CheckMastersChanged();
+			bool rsw = global::w.ClinicSettings.m_blnMastersChanged;
 			if (rsw)
 			{
-				global::w.ClinicSettings.rsw = false;
+				global::w.ClinicSettings.m_blnMastersChanged = false;
 				this.wqw();
 			}
 		}

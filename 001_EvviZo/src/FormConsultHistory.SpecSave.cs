@@ -276,8 +276,8 @@ namespace EvviZo
             stringBuilder.Append(g.zfi() + SqlQuote(mta.c) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(mta.Q) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(mta.O) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.y(mta.O)) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.rsy(mta.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.GetInsCorpName(mta.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.GetInsPlanName(mta.O)) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(mta.L) + g.ydw());
             stringBuilder.Append((string)g.zhs() + g.zhp() + g.zhq() + g.zhq() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq());
             stringBuilder.Append((string)g.zhp() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.aocs() + g.zhp() + g.zhp());

@@ -251,7 +251,7 @@ namespace EvviZo
             switch (nqu.aas)
             {
                 case 0:
-                    if (!global::w.ClinicSettings.xje() && !this.s(null))
+                    if (!global::w.ClinicSettings.IsUseEparkReception() && !this.s(null))
                     {
                         return;
                     }

@@ -13,7 +13,7 @@ namespace EvviZo
 	    /// fails; an unknown customer id shows a message but still returns true.
 	    /// </summary>
 	    private bool __n6b86b273ff34fce19d6b804e(string as_cust_id) {
-	        string ls_dir_name = global::w.ClinicSettings.xjj();
+	        string ls_dir_name = global::w.ClinicSettings.GetCustCsvExportFolder();
 	        string ls_drive_name;
 	
 	        // リージアス出力先フォルダが、C:の場合は、実際の起動ドライブに書き換え
@@ -367,7 +367,7 @@ namespace EvviZo
 	    private void wG(string as_value){
 	
 	        // Uses the same Light product check as the other external links before sending.
-	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ClinicSettings.xis()) {
+	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ClinicSettings.IsUseSugodaseCR()) {
 	            global::w.EtcFunction.OutputSugodaseCR(as_value);
 	        }
 	
@@ -375,7 +375,7 @@ namespace EvviZo
 
 	    // ラボクオールCR連携
 	    private void __na9c7d3f3c1a0267175cb4b6f(int an_value) {
-	        if (global::w.ClinicSettings.xix()) {
+	        if (global::w.ClinicSettings.IsUseLaboQualCR()) {
 	            global::w.EtcFunction.OutputLaboQualCR(an_value);
 	        }
 	    }
@@ -383,7 +383,7 @@ namespace EvviZo
 	    // ペピイ連携
 	    private void __n8241649609f88ccd2a0a5b23(int an_value)
 	    {
-	        if (global::w.ClinicSettings.xjc()) {
+	        if (global::w.ClinicSettings.IsUsePeppy()) {
 	            global::w.EtcFunction.OutputPeppy(an_value);
 	        }
 

@@ -328,7 +328,7 @@ namespace EvviZo
             if (args.KeyCode == Keys.F4)
             {
                 args.Handled = true;
-                if (ag.xjs())
+                if (ag.IsUseCardReaderF4())
                 {
                     try
                     {
@@ -496,7 +496,7 @@ namespace EvviZo
             var proname = "";
             var slipno = "";
 
-            var ck = ag.xjb();
+            var ck = ag.GetRewritePrintInfo();
             string[] txr_Lines = Strings.Split(this.a(ck, nqu), (string)g.kk.ypl());
 
 

@@ -96,8 +96,8 @@ namespace EvviZo
                         pet.D = (row[(string)kk.adup()] is DBNull) ? "" : row[(string)kk.adup()].ToString();
                         pet.R = (row[(string)kk.aduq()] is DBNull) ? "" : Conversions.ToString(row[(string)kk.aduq()]);
                         pet.O = (row[(string)kk.yhf()] is DBNull) ? "" : row[(string)kk.yhf()].ToString();
-                        pet.abb = ClinicSettings.y(pet.O);
-                        pet.T = ClinicSettings.rsy(pet.O);
+                        pet.abb = ClinicSettings.GetInsCorpName(pet.O);
+                        pet.T = ClinicSettings.GetInsPlanName(pet.O);
                         pet.L = (row[(string)kk.adur()] is DBNull) ? "" : row[(string)kk.adur()].ToString();
                         pet.B = (row[(string)kk.adus()] is DBNull) ? "" : row[(string)kk.adus()].ToString();
                         pet.U = (row[(string)kk.ykj()] is DBNull) ? "" : Conversions.ToString(row[(string)kk.ykj()]);
@@ -145,7 +145,7 @@ namespace EvviZo
 
         private void b(object sender, PreviewKeyDownEventArgs e)
         {
-            if (ClinicSettings.xku() && ((e.KeyCode == Keys.Up) || (e.KeyCode == Keys.Down)))
+            if (ClinicSettings.IsPetListScrollOnly() && ((e.KeyCode == Keys.Up) || (e.KeyCode == Keys.Down)))
             {
                 this.ntd = true;
             }

@@ -75,8 +75,8 @@ namespace EvviZo
                 dr[global::g.kk.aduc()] = fe_cust_split.t;
                 dr[global::g.kk.adud()] = fe_cust_split.M;
                 dr[global::g.kk.ymb()] = fe_cust_split.K;
-                dr[global::g.kk.abgm()] = global::w.ClinicSettings.y(fe_cust_split.O);
-                dr[global::g.kk.abgn()] = global::w.ClinicSettings.rsy(fe_cust_split.O);
+                dr[global::g.kk.abgm()] = global::w.ClinicSettings.GetInsCorpName(fe_cust_split.O);
+                dr[global::g.kk.abgn()] = global::w.ClinicSettings.GetInsPlanName(fe_cust_split.O);
                 dr[global::g.kk.yhf()] = fe_cust_split.O;
                 dr[global::g.kk.adur()] = fe_cust_split.L;
                 dr[global::g.kk.adus()] = fe_cust_split.B;
@@ -299,7 +299,7 @@ namespace EvviZo
 
                     cn.Open();
 
-                    string str_sql = global::g.kk.yyj() + global::w.ac.TBL_SPEC + global::g.kk.alxq() + EscapeSqlLiteral(fe_cust_split.c) + global::g.kk.alxr() + EscapeSqlLiteral(fe_cust_split.Q) + global::g.kk.alxs() + EscapeSqlLiteral(fe_cust_split.O) + global::g.kk.alxt() + EscapeSqlLiteral(global::w.ClinicSettings.y(fe_cust_split.O)) + global::g.kk.alxu() + EscapeSqlLiteral(global::w.ClinicSettings.rsy(fe_cust_split.O)) + global::g.kk.alxv() + EscapeSqlLiteral(fe_cust_split.L) + global::g.kk.alxw() + Conversions.ToString(fe_cust_split.w);
+                    string str_sql = global::g.kk.yyj() + global::w.ac.TBL_SPEC + global::g.kk.alxq() + EscapeSqlLiteral(fe_cust_split.c) + global::g.kk.alxr() + EscapeSqlLiteral(fe_cust_split.Q) + global::g.kk.alxs() + EscapeSqlLiteral(fe_cust_split.O) + global::g.kk.alxt() + EscapeSqlLiteral(global::w.ClinicSettings.GetInsCorpName(fe_cust_split.O)) + global::g.kk.alxu() + EscapeSqlLiteral(global::w.ClinicSettings.GetInsPlanName(fe_cust_split.O)) + global::g.kk.alxv() + EscapeSqlLiteral(fe_cust_split.L) + global::g.kk.alxw() + Conversions.ToString(fe_cust_split.w);
                     cm.CommandText = str_sql;
 
                     cm.ExecuteNonQuery();
@@ -414,7 +414,7 @@ namespace EvviZo
                             SetCustDetail(customer_no_split.Split('-')[0]);
                             F(customer_no_split.Split('-')[0], customer_no_split);
 
-                            if (global::w.ClinicSettings.xis())
+                            if (global::w.ClinicSettings.IsUseSugodaseCR())
                             {
                                 global::w.EtcFunction.OutputSugodaseCR(customer_no_split);
                             }

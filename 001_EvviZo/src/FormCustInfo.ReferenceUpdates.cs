@@ -137,7 +137,7 @@ namespace EvviZo
 		}
 		private void SendLinkUpdate(int first, int second)
 		{
-			if (global::w.ClinicSettings.xkh()) {
+			if (global::w.ClinicSettings.IsUseRecordInfoFile()) {
 				global::w.EtcFunction.CreateRecordInfoFile(first, second);
 			}
 		}
@@ -354,8 +354,8 @@ namespace EvviZo
 				sql.Append((string) global::g.kk.akzq()  + EscapeSqlText(pet.M) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzr()  + EscapeSqlText(pet.K) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzs()  + ((pet.R != null) ? EscapeSqlText(pet.R) : "") + ((string) global::g.kk.ydw()));
-				sql.Append((string) global::g.kk.akzt()  + EscapeSqlText(global::w.ClinicSettings.y(pet.O)) + ((string) global::g.kk.ydw()));
-				sql.Append((string) global::g.kk.akzu()  + EscapeSqlText(global::w.ClinicSettings.rsy(pet.O)) + ((string) global::g.kk.ydw()));
+				sql.Append((string) global::g.kk.akzt()  + EscapeSqlText(global::w.ClinicSettings.GetInsCorpName(pet.O)) + ((string) global::g.kk.ydw()));
+				sql.Append((string) global::g.kk.akzu()  + EscapeSqlText(global::w.ClinicSettings.GetInsPlanName(pet.O)) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzv()  + EscapeSqlText(pet.O) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzw()  + EscapeSqlText(pet.L) + ((string) global::g.kk.ydw()));
 				sql.Append((string) global::g.kk.akzx()  + EscapeSqlText(pet.B) + ((string) global::g.kk.ydw()));

@@ -17,7 +17,7 @@ namespace EvviZo
             System.Collections.IEnumerator rows = default;
             short deviceType = default;
             string nextReserve = "";
-            string rewriteMode = global::w.ClinicSettings.xjb();
+            string rewriteMode = global::w.ClinicSettings.GetRewritePrintInfo();
             System.Data.SqlClient.SqlConnection connection;
             System.Data.SqlClient.SqlCommand command;
             System.Data.DataTable pets;
@@ -133,7 +133,7 @@ namespace EvviZo
                 }
             }
 
-            string deviceSetting = global::w.ClinicSettings.xiw();
+            string deviceSetting = global::w.ClinicSettings.GetRewritePrinterType();
             int deviceKind = global::w.ClinicSettings.GetRewriteCardKind();
             string deviceName = "";
             int initResult = -999;
@@ -154,7 +154,7 @@ namespace EvviZo
                 Cursor = System.Windows.Forms.Cursors.WaitCursor;
                 global::w.RewriteCard.sBln_RWInitFlag = false;
                 global::w.RewriteCard.sBln_RWCancel = false;
-                global::w.ClinicSettings.xju();
+                global::w.ClinicSettings.SetRewriteComPara();
                 switch (deviceKind - 1)
                 {
                     case 0:
@@ -167,7 +167,7 @@ namespace EvviZo
                     case 1:
                         {
                             deviceName = (string)global::g.kk.alqy();
-                            switch (global::w.ClinicSettings.rtf())
+                            switch (global::w.ClinicSettings.GetRewriteWhiteCardKind())
                             {
                                 case 0:
                                     {

@@ -376,7 +376,7 @@ namespace EvviZo
 				fields[(string)global::g.kk.almv()].Visible = true;
 				fields[(string)global::g.kk.almv()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almw()].Visible = true;
-				fields[(string)global::g.kk.almw()].ForeColor = global::w.ClinicSettings.xja();
+				fields[(string)global::g.kk.almw()].ForeColor = global::w.ClinicSettings.GetHighlightColor();
 				fields[(string)global::g.kk.almw()].Value = (string)global::g.kk.yif() + nsc.ToString((string)global::g.kk.yie());
 				fields[(string)global::g.kk.almx()].Visible = true;
 				fields[(string)global::g.kk.almx()].Value = global::g.kk.yjo();
@@ -431,7 +431,7 @@ namespace EvviZo
 			{
 				fields[(string)global::g.kk.almn()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almo()].Value = (string)global::g.kk.yif() + nsc.ToString((string)global::g.kk.yie());
-				fields[(string)global::g.kk.almo()].ForeColor = global::w.ClinicSettings.xja();
+				fields[(string)global::g.kk.almo()].ForeColor = global::w.ClinicSettings.GetHighlightColor();
 
             }
 			fields[(string)global::g.kk.almr()].Value = nse.ToString((string)global::g.kk.yie());
@@ -512,7 +512,7 @@ namespace EvviZo
 				fields[(string)global::g.kk.almx()].Visible = true;
 				fields[(string)global::g.kk.almx()].Value = global::g.kk.yjk();
 				fields[(string)global::g.kk.almy()].Visible = true;
-				fields[(string)global::g.kk.almy()].ForeColor = global::w.ClinicSettings.xja();
+				fields[(string)global::g.kk.almy()].ForeColor = global::w.ClinicSettings.GetHighlightColor();
 				fields[(string)global::g.kk.almy()].Value = (string)global::g.kk.yif() + nsc.ToString((string)global::g.kk.yie());
 				fields[(string)global::g.kk.almz()].Visible = true;
 				fields[(string)global::g.kk.almz()].Value = global::g.kk.yjo();

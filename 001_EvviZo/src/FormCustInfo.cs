@@ -180,7 +180,7 @@ namespace EvviZo
 		{
 			bool flag = false;
 			bool result;
-			if (global::w.ClinicSettings.z())
+			if (global::w.ClinicSettings.IsCustNoDigitLimited())
 			{
 				try
 				{

@@ -14,8 +14,8 @@ namespace EvviZo
 		{
 			lbl_visitor_date.Text = DateAndTime.Today.ToString("yyyy/MM/dd");
 			lbl_warn_pastdate.Visible = false;
-			c1fg_visitor.Visible = !global::w.ClinicSettings.xje();
-			c1fg_visitor_epark.Visible = global::w.ClinicSettings.xje();
+			c1fg_visitor.Visible = !global::w.ClinicSettings.IsUseEparkReception();
+			c1fg_visitor_epark.Visible = global::w.ClinicSettings.IsUseEparkReception();
 			PetCheckerIn();
 		}
 

@@ -164,7 +164,7 @@ namespace EvviZo
 		//**受付管理一覧再取得
 		public void DispVisitorList()
 		{
-			if (!global::w.ClinicSettings.xje()) {
+			if (!global::w.ClinicSettings.IsUseEparkReception()) {
 				LoadVisitorList(DateAndTime.Today);
 			} else {
 				LoadVisitorListEpark(DateAndTime.Today);
@@ -750,7 +750,7 @@ namespace EvviZo
 			if (dlg.ShowDialog(this) != System.Windows.Forms.DialogResult.OK) {
 				return;
 			}
-			bool listFlag = global::w.ClinicSettings.xis();
+			bool listFlag = global::w.ClinicSettings.IsUseSugodaseCR();
 			if (listFlag) {
 				AddedKarteNoList_at_AddButton.Clear();
 			}
@@ -762,10 +762,10 @@ namespace EvviZo
 			if (listFlag) {
 				global::w.EtcFunction.OutputSugodaseCR(AddedKarteNoList_at_AddButton);
 			}
-			if (global::w.ClinicSettings.xix()) {
+			if (global::w.ClinicSettings.IsUseLaboQualCR()) {
 				global::w.EtcFunction.OutputLaboQualCR(dlg.cust_no);
 			}
-			if (global::w.ClinicSettings.xjc()) {
+			if (global::w.ClinicSettings.IsUsePeppy()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
@@ -781,7 +781,7 @@ namespace EvviZo
 				} catch (Exception) {
 				}
 			}
-			if (global::w.ClinicSettings.xkh()) {
+			if (global::w.ClinicSettings.IsUseRecordInfoFile()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
@@ -880,7 +880,7 @@ namespace EvviZo
 			if (dlg.ShowDialog(this) != System.Windows.Forms.DialogResult.OK) {
 				return;
 			}
-			bool listFlag = global::w.ClinicSettings.xis();
+			bool listFlag = global::w.ClinicSettings.IsUseSugodaseCR();
 			if (listFlag) {
 				AddedKarteNoList_at_AddButton.Clear();
 			}
@@ -900,10 +900,10 @@ namespace EvviZo
 			if (listFlag) {
 				global::w.EtcFunction.OutputSugodaseCR(AddedKarteNoList_at_AddButton);
 			}
-			if (global::w.ClinicSettings.xix()) {
+			if (global::w.ClinicSettings.IsUseLaboQualCR()) {
 				global::w.EtcFunction.OutputLaboQualCR(Conversions.ToInteger(dlg.customer_id));
 			}
-			if (global::w.ClinicSettings.xjc()) {
+			if (global::w.ClinicSettings.IsUsePeppy()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqf()) + Conversions.ToString(Conversions.ToInteger(dlg.customer_id)) + ((string)global::g.kk.yqa());
@@ -919,7 +919,7 @@ namespace EvviZo
 				} catch (Exception) {
 				}
 			}
-			if (global::w.ClinicSettings.xkh()) {
+			if (global::w.ClinicSettings.IsUseRecordInfoFile()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
@@ -1831,7 +1831,7 @@ namespace EvviZo
 
 		private void DispVisitorList(DateTime date)
 		{
-			if (!global::w.ClinicSettings.xje()) {
+			if (!global::w.ClinicSettings.IsUseEparkReception()) {
 				this.DispVisitorList_B(date);
 			} else {
 				this.DispVisitorList_A(date);

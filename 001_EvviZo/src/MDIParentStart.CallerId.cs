@@ -508,7 +508,7 @@ namespace EvviZo
 			{
 
 				string sIp = global::g.kk.adju();
-				string sPort = global::w.ClinicSettings.rth();
+				string sPort = global::w.ClinicSettings.GetUdpPort();
 				// The payload is sHai16 and sCno joined by the separator from zae(), sent as
 				// UTF-8; send failures are swallowed.
 				var byt = System.Text.Encoding.UTF8.GetBytes(sHai16 + global::g.kk.zae() + sCno);
@@ -552,7 +552,7 @@ namespace EvviZo
 			string sPort = "";
 			try
 			{
-				sPort = global::w.ClinicSettings.rth();
+				sPort = global::w.ClinicSettings.GetUdpPort();
 				System.Net.IPEndPoint iep = new System.Net.IPEndPoint(System.Net.IPAddress.Any, Conversions.ToInteger(sPort));
 				rlh = new System.Net.Sockets.UdpClient(iep);
 				rlh.BeginReceive(new System.AsyncCallback(this.UdpReceiveCallback), rlh);

@@ -646,7 +646,7 @@ namespace EvviZo
 			{
 				if (form.rjy != null && form.rjy.IsOpen)
 				{
-					string terminal = ClinicSettings.S();
+					string terminal = ClinicSettings.GetCallerIdTerminal();
 					if (Operators.CompareString(terminal, ac.ALOHA, false) == 0)
 					{
 						form.rkr.Clear();
@@ -707,7 +707,7 @@ namespace EvviZo
 			{
 				// The terminal type is checked when the dialog is created. Changing it later does
 				// not change an open dialog.
-				bool isAloha = Operators.CompareString(ClinicSettings.S(), ac.ALOHA, false) == 0;
+				bool isAloha = Operators.CompareString(ClinicSettings.GetCallerIdTerminal(), ac.ALOHA, false) == 0;
 				if (form.rlk == null)
 				{
 					form.rlk = new DialogCallingHistory(form, form.rld, isAloha);

@@ -314,7 +314,7 @@ namespace EvviZo.Tests.Jobs
 		{
 			FormAccount screen = Open().childFormAccount;
 			// The insurance plan table as the program starts: not read yet.
-			typeof(FormAccount).Assembly.GetType("w.ClinicSettings").GetField("rrv", Reflect.Any).SetValue(null, null);
+			typeof(FormAccount).Assembly.GetType("w.ClinicSettings").GetField("dtInsPlan", Reflect.Any).SetValue(null, null);
 			Exception stop = Assert.ThrowsAny<Exception>(() => Press(screen, button));
 			Assert.IsType<TypeInitializationException>(stop.InnerException);
 		}

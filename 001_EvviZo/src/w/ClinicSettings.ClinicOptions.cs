@@ -10,7 +10,7 @@ namespace w
     {
         // Master and setting tables, filled by the Load methods (the pet tables are those of
         // ClinicSettings.cs, read here under their other names).
-        internal static DataTable rrb;
+        internal static DataTable dtPostcardSetting;
 
         internal static DataTable rrn
         {
@@ -42,42 +42,42 @@ namespace w
             set { dtPetLikefood = value; }
         }
 
-        internal static DataTable rrs;
+        internal static DataTable dtBloodEval;
 
-        internal static DataTable rrt;
+        internal static DataTable dtBloodFinding;
 
-        internal static DataTable rru;
+        internal static DataTable dtInsInfo;
 
-        internal static DataTable rrv;
+        internal static DataTable dtInsPlan;
 
-        internal static DataTable rrw;
+        internal static DataTable dtCheetsSeq;
 
-        internal static DataTable rrx;
+        internal static DataTable dtNd;
 
-        internal static DataTable rrz;
+        internal static DataTable dtReserveLabel;
 
-        internal static DataTable rsa;
+        internal static DataTable dtUserFlag;
 
-        internal static DataTable rsb;
+        internal static DataTable dtSysCoordinate;
 
-        internal static DataTable rsc;
+        internal static DataTable dtDeadLost;
 
-        internal static DataTable rsf;
+        internal static DataTable dtConvertLANKind;
 
-        internal static DataTable rsg;
+        internal static DataTable dtSysColor;
 
-        internal static DataTable rsh;
+        internal static DataTable dtLmt;
 
-        internal static DataTable rsi;
+        internal static DataTable dtSysSetting;
 
-        internal static DataTable rsj;
+        internal static DataTable dtPC;
 
         internal static DataTable rsu;
 
         // Registry groups and text pieces (hidden names).
-        internal static string rry = Conversions.ToString(global::g.kk.bzip());
+        internal static string m_strNdRegGroup = Conversions.ToString(global::g.kk.bzip());
 
-        internal static string rsk = Conversions.ToString(global::g.kk.bziq());
+        internal static string m_strHandyStartRegGroup = Conversions.ToString(global::g.kk.bziq());
 
         internal static string rsq = Conversions.ToString(global::g.kk.bzir());
 
@@ -89,10 +89,10 @@ namespace w
 
         internal static string rsp = Conversions.ToString(global::g.kk.bziv());
 
-        internal static string rsr = Conversions.ToString(global::g.kk.bziw());
+        internal static string m_strRecordInfoSection = Conversions.ToString(global::g.kk.bziw());
 
-        // Cached settings section (see xkh).
-        internal static string rss;
+        // Cached settings section (see IsUseRecordInfoFile).
+        internal static string m_strRecordInfoSettings;
 
         /// <summary>
         /// The settings text of this PC: the lines GetSetting reads from the database.
@@ -139,10 +139,10 @@ namespace w
             return ё.GetRecord4DeviceNo();
         }
 
-        // Settings read from the settings text (t), in the shape of xjn, n and xjg.
+        // Settings read from the settings text (GetSettingValue), in the shape of xjn, GetNumberPrefix and GetNumberLength.
         internal static bool d()
         {
-            string text = t((string)global::g.kk.bzix());
+            string text = GetSettingValue((string)global::g.kk.bzix());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -154,7 +154,7 @@ namespace w
 
         internal static bool xip()
         {
-            string text = t((string)global::g.kk.bziy());
+            string text = GetSettingValue((string)global::g.kk.bziy());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -166,7 +166,7 @@ namespace w
 
         internal static bool xjk()
         {
-            string text = t((string)global::g.kk.bziz());
+            string text = GetSettingValue((string)global::g.kk.bziz());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -178,7 +178,7 @@ namespace w
 
         internal static bool xks()
         {
-            string text = t((string)global::g.kk.bzja());
+            string text = GetSettingValue((string)global::g.kk.bzja());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -190,7 +190,7 @@ namespace w
 
         internal static bool xiq()
         {
-            string text = t((string)global::g.kk.bzjb());
+            string text = GetSettingValue((string)global::g.kk.bzjb());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -202,7 +202,7 @@ namespace w
 
         internal static bool xjp()
         {
-            string text = t((string)global::g.kk.bzjc());
+            string text = GetSettingValue((string)global::g.kk.bzjc());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -214,7 +214,7 @@ namespace w
 
         internal static bool xjq()
         {
-            string text = t((string)global::g.kk.bzjd());
+            string text = GetSettingValue((string)global::g.kk.bzjd());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -224,9 +224,9 @@ namespace w
             return enabled;
         }
 
-        internal static bool xji()
+        internal static bool IsUseVfd()
         {
-            string text = t((string)global::g.kk.bzje());
+            string text = GetSettingValue((string)global::g.kk.bzje());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -236,28 +236,28 @@ namespace w
             return enabled;
         }
 
-        internal static string S()
+        internal static string GetCallerIdTerminal()
         {
-            string value = t((string)global::g.kk.bzjf());
+            string value = GetSettingValue((string)global::g.kk.bzjf());
             return value;
         }
 
         internal static string X()
         {
-            string value = t((string)global::g.kk.bzjg());
+            string value = GetSettingValue((string)global::g.kk.bzjg());
             return value;
         }
 
-        internal static string xkp()
+        internal static string GetVfdComPort()
         {
-            string value = t((string)global::g.kk.bzjh());
+            string value = GetSettingValue((string)global::g.kk.bzjh());
             return value;
         }
 
         internal static int h()
         {
             int number = 0;
-            string text = t((string)global::g.kk.bzji()).Trim();
+            string text = GetSettingValue((string)global::g.kk.bzji()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);
@@ -265,10 +265,10 @@ namespace w
             return number;
         }
 
-        internal static int H()
+        internal static int GetVfdOutputMode()
         {
             int number = 0;
-            string text = t((string)global::g.kk.bzjj()).Trim();
+            string text = GetSettingValue((string)global::g.kk.bzjj()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);
@@ -279,7 +279,7 @@ namespace w
         internal static int rtd()
         {
             int number = 0;
-            string text = t((string)global::g.kk.bzjk()).Trim();
+            string text = GetSettingValue((string)global::g.kk.bzjk()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);

@@ -69,11 +69,11 @@ namespace w
 
             private static DataRow PlanRow(string plan_code)
             {
-                if (rrv == null)
+                if (dtInsPlan == null)
                 {
                     LoadInsPlan();
                 }
-                DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + (plan_code ?? "").Replace("'", "''") + "'");
+                DataRow[] rows = dtInsPlan.Select(ac.COL_PLAN_CODE + " = '" + (plan_code ?? "").Replace("'", "''") + "'");
                 return (rows.Length > 0) ? rows[0] : null;
             }
 
@@ -419,19 +419,19 @@ namespace w
 
             internal static void LoadBloodEval()
             {
-                rrs = new DataTable();
+                dtBloodEval = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_EVAL, ac.ConnectionString2))
                 {
-                    adapter.Fill(rrs);
+                    adapter.Fill(dtBloodEval);
                 }
             }
 
             internal static void LoadBloodFinding()
             {
-                rrt = new DataTable();
+                dtBloodFinding = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_BLOOD_EXAM_FINDING, ac.ConnectionString2))
                 {
-                    adapter.Fill(rrt);
+                    adapter.Fill(dtBloodFinding);
                 }
             }
 
@@ -492,38 +492,38 @@ namespace w
 
             internal static void LoadInsInfo()
             {
-                rru = new DataTable();
+                dtInsInfo = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS, ac.ConnectionString2))
                 {
-                    adapter.Fill(rru);
+                    adapter.Fill(dtInsInfo);
                 }
             }
 
             internal static void LoadInsPlan()
             {
-                rrv = new DataTable();
+                dtInsPlan = new DataTable();
                 using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_INS_PLAN, ac.ConnectionString2))
                 {
-                    adapter.Fill(rrv);
+                    adapter.Fill(dtInsPlan);
                 }
             }
 
             internal static DataTable GetInsInfoDataTable()
             {
-                if (rru == null)
+                if (dtInsInfo == null)
                 {
                     LoadInsInfo();
                 }
-                return rru;
+                return dtInsInfo;
             }
 
             internal static DataTable GetInsPlanDataTable()
             {
-                if (rrv == null)
+                if (dtInsPlan == null)
                 {
                     LoadInsPlan();
                 }
-                return rrv;
+                return dtInsPlan;
             }
 
             internal static string GetInsClinicCode_Anicom()
@@ -641,11 +641,11 @@ namespace w
 
             internal static bool IsUseInsWebApproval(ac.InsuranceType ins_type)
             {
-                if (rru == null)
+                if (dtInsInfo == null)
                 {
                     LoadInsInfo();
                 }
-                DataRow[] rows = rru.Select(ac.COL_INS_ID + " = " + Conversions.ToString((int)ins_type));
+                DataRow[] rows = dtInsInfo.Select(ac.COL_INS_ID + " = " + Conversions.ToString((int)ins_type));
                 return rows.Length > 0 && Conversions.ToBoolean(rows[0][ac.COL_WEB_APP]);
             }
 
@@ -662,11 +662,11 @@ namespace w
 
             internal static string GetInsOnlineClameUrlPre(ac.InsuranceType ins_type)
             {
-                if (rru == null)
+                if (dtInsInfo == null)
                 {
                     LoadInsInfo();
                 }
-                DataRow[] rows = rru.Select(ac.COL_INS_ID + " = " + Conversions.ToString((int)ins_type));
+                DataRow[] rows = dtInsInfo.Select(ac.COL_INS_ID + " = " + Conversions.ToString((int)ins_type));
                 return (rows.Length > 0) ? Conversions.ToString(rows[0][(string)global::g.kk.bzmt()]) : "";
             }
 

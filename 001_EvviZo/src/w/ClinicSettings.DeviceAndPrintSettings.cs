@@ -39,14 +39,14 @@ namespace w
             }
 
             /// <summary>
-            /// Replaces the cached ClinicSettings.rrx table on every call; it is never cleared or reused here.
+            /// Replaces the cached ClinicSettings.dtNd table on every call; it is never cleared or reused here.
             /// </summary>
             internal static void LoadNdTable()
             {
                 using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_ND, ac.ConnectionString2))
                 {
-                    ClinicSettings.rrx = new System.Data.DataTable();
-                    da.Fill(ClinicSettings.rrx);
+                    ClinicSettings.dtNd = new System.Data.DataTable();
+                    da.Fill(ClinicSettings.dtNd);
                 }
             }
 
@@ -58,8 +58,8 @@ namespace w
             {
                 using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_RESERVE_LABEL + " ORDER BY LAVEL", ac.ConnectionString2))
                 {
-                    ClinicSettings.rrz = new System.Data.DataTable();
-                    da.Fill(ClinicSettings.rrz);
+                    ClinicSettings.dtReserveLabel = new System.Data.DataTable();
+                    da.Fill(ClinicSettings.dtReserveLabel);
                 }
             }
 
@@ -68,12 +68,12 @@ namespace w
             /// </summary>
             internal static System.Data.DataTable GetReserveLabelTable()
             {
-                if (ClinicSettings.rrz == null)
+                if (ClinicSettings.dtReserveLabel == null)
                 {
                     LoadReserveLabel();
                 }
 
-                return ClinicSettings.rrz;
+                return ClinicSettings.dtReserveLabel;
             }
 
             /// <summary>
@@ -84,14 +84,14 @@ namespace w
             {
                 System.Drawing.Color functionReturnValue = System.Drawing.Color.White;
 
-                if (ClinicSettings.rrz == null)
+                if (ClinicSettings.dtReserveLabel == null)
                 {
                     LoadReserveLabel();
                 }
 
                 // The number is built into the filter text, so an int value always gives a
                 // well-formed filter such as "LAVEL=3".
-                System.Data.DataRow[] rows = ClinicSettings.rrz.Select("LAVEL=" + System.Convert.ToString(lavel));
+                System.Data.DataRow[] rows = ClinicSettings.dtReserveLabel.Select("LAVEL=" + System.Convert.ToString(lavel));
 
                 if (rows.Length > 0)
                 {
@@ -104,15 +104,15 @@ namespace w
             }
 
             /// <summary>
-            /// Fills ClinicSettings.rsb, which every GetRecordN and GetServer method below reads. Those
+            /// Fills ClinicSettings.dtSysCoordinate, which every GetRecordN and GetServer method below reads. Those
             /// methods, apart from GetRecord4Settings, throw if this has not run first.
             /// </summary>
             internal static void LoadSysCoordinate()
             {
                 using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SYS_COORDINATE, ac.ConnectionString2))
                 {
-                    ClinicSettings.rsb = new System.Data.DataTable();
-                    da.Fill(ClinicSettings.rsb);
+                    ClinicSettings.dtSysCoordinate = new System.Data.DataTable();
+                    da.Fill(ClinicSettings.dtSysCoordinate);
                 }
             }
 
@@ -122,12 +122,12 @@ namespace w
             /// </summary>
             internal static bool GetRecord1Enabled()
             {
-                return System.Convert.ToBoolean(ClinicSettings.rsb.Select("NO=1")[0]["RECORD_ENABLED"]);
+                return System.Convert.ToBoolean(ClinicSettings.dtSysCoordinate.Select("NO=1")[0]["RECORD_ENABLED"]);
             }
 
             internal static int GetRecord1DeviceNo()
             {
-                return System.Convert.ToInt32(ClinicSettings.rsb.Select("NO=1")[0]["RECORD_DEVICE_NO"]);
+                return System.Convert.ToInt32(ClinicSettings.dtSysCoordinate.Select("NO=1")[0]["RECORD_DEVICE_NO"]);
             }
 
             /// <summary>
@@ -138,7 +138,7 @@ namespace w
             {
                 string functionReturnValue = "";
 
-                functionReturnValue = System.Convert.ToString(ClinicSettings.rsb.Select("NO=1")[0]["RECORD_PATH"]);
+                functionReturnValue = System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=1")[0]["RECORD_PATH"]);
 
                 if (functionReturnValue == "")
                 {
@@ -150,7 +150,7 @@ namespace w
 
             internal static int GetRecord2DeviceNo()
             {
-                return System.Convert.ToInt32(ClinicSettings.rsb.Select("NO=2")[0]["RECORD_DEVICE_NO"]);
+                return System.Convert.ToInt32(ClinicSettings.dtSysCoordinate.Select("NO=2")[0]["RECORD_DEVICE_NO"]);
             }
 
             /// <summary>
@@ -176,12 +176,12 @@ namespace w
 
             internal static bool GetRecord3Enabled()
             {
-                return System.Convert.ToBoolean(ClinicSettings.rsb.Select("NO=3")[0]["RECORD_ENABLED"]);
+                return System.Convert.ToBoolean(ClinicSettings.dtSysCoordinate.Select("NO=3")[0]["RECORD_ENABLED"]);
             }
 
             internal static int GetRecord3DeviceNo()
             {
-                return System.Convert.ToInt32(ClinicSettings.rsb.Select("NO=3")[0]["RECORD_DEVICE_NO"]);
+                return System.Convert.ToInt32(ClinicSettings.dtSysCoordinate.Select("NO=3")[0]["RECORD_DEVICE_NO"]);
             }
 
             /// <summary>
@@ -191,7 +191,7 @@ namespace w
             {
                 string functionReturnValue = "";
 
-                functionReturnValue = System.Convert.ToString(ClinicSettings.rsb.Select("NO=3")[0]["RECORD_PATH"]);
+                functionReturnValue = System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=3")[0]["RECORD_PATH"]);
 
                 if (functionReturnValue == "")
                 {
@@ -207,16 +207,16 @@ namespace w
             /// </summary>
             internal static string[] GetRecord4Settings()
             {
-                if (ClinicSettings.rsb == null)
+                if (ClinicSettings.dtSysCoordinate == null)
                 {
                     using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_SYS_COORDINATE, ac.ConnectionString2))
                     {
-                        ClinicSettings.rsb = new System.Data.DataTable();
-                        da.Fill(ClinicSettings.rsb);
+                        ClinicSettings.dtSysCoordinate = new System.Data.DataTable();
+                        da.Fill(ClinicSettings.dtSysCoordinate);
                     }
                 }
 
-                System.Data.DataRow dr = ClinicSettings.rsb.Select("NO=4")[0];
+                System.Data.DataRow dr = ClinicSettings.dtSysCoordinate.Select("NO=4")[0];
                 // Returns a three-item array: enabled as "1" or "0", the device number as text,
                 // and the raw path. No default path is applied here.
                 return new string[]
@@ -229,12 +229,12 @@ namespace w
 
             internal static bool GetRecord4Enabled()
             {
-                return System.Convert.ToBoolean(ClinicSettings.rsb.Select("NO=4")[0]["RECORD_ENABLED"]);
+                return System.Convert.ToBoolean(ClinicSettings.dtSysCoordinate.Select("NO=4")[0]["RECORD_ENABLED"]);
             }
 
             internal static int GetRecord4DeviceNo()
             {
-                return System.Convert.ToInt32(ClinicSettings.rsb.Select("NO=4")[0]["RECORD_DEVICE_NO"]);
+                return System.Convert.ToInt32(ClinicSettings.dtSysCoordinate.Select("NO=4")[0]["RECORD_DEVICE_NO"]);
             }
 
             /// <summary>
@@ -243,7 +243,7 @@ namespace w
             /// </summary>
             internal static bool IsRecord4DeviceFirst8()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=4")[0]["RECORD_DEVICE_NO"]).Substring(0, 1) == "8";
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=4")[0]["RECORD_DEVICE_NO"]).Substring(0, 1) == "8";
             }
 
             /// <summary>
@@ -254,7 +254,7 @@ namespace w
             {
                 bool functionReturnValue = false;
 
-                string str1 = System.Convert.ToString(ClinicSettings.rsb.Select("NO=4")[0]["RECORD_DEVICE_NO"]);
+                string str1 = System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=4")[0]["RECORD_DEVICE_NO"]);
 
                 if (str1.Length == 2)
                 {
@@ -275,7 +275,7 @@ namespace w
             {
                 string functionReturnValue = "";
 
-                functionReturnValue = System.Convert.ToString(ClinicSettings.rsb.Select("NO=4")[0]["RECORD_PATH"]);
+                functionReturnValue = System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=4")[0]["RECORD_PATH"]);
 
                 if (functionReturnValue == "")
                 {
@@ -290,79 +290,79 @@ namespace w
             /// </summary>
             internal static bool GetServerEnabled()
             {
-                return System.Convert.ToBoolean(ClinicSettings.rsb.Select("NO=5")[0]["RECORD_ENABLED"]);
+                return System.Convert.ToBoolean(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["RECORD_ENABLED"]);
             }
 
             internal static string GetServerIp()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=5")[0]["SERVER_IP"]);
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["SERVER_IP"]);
             }
 
             internal static string GetServerUser()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=5")[0]["SERVER_USER"]);
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["SERVER_USER"]);
             }
 
             internal static string GetServerPass()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=5")[0]["SERVER_PASS"]);
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["SERVER_PASS"]);
             }
 
             internal static string GetGetFilePath()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=5")[0]["GETFILE_PATH"]);
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["GETFILE_PATH"]);
             }
 
             internal static string GetGetFileName()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=5")[0]["GETFILE_NAME"]);
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["GETFILE_NAME"]);
             }
 
             internal static string GetSaveFileName()
             {
-                return System.Convert.ToString(ClinicSettings.rsb.Select("NO=5")[0]["SAVEFILE_NAME"]);
+                return System.Convert.ToString(ClinicSettings.dtSysCoordinate.Select("NO=5")[0]["SAVEFILE_NAME"]);
             }
 
             /// <summary>
-            /// Loads the dead and lost comment row into ClinicSettings.rsc. The two getters below load it
+            /// Loads the dead and lost comment row into ClinicSettings.dtDeadLost. The two getters below load it
             /// themselves if it is still null.
             /// </summary>
             internal static void LoadDeadLost()
             {
                 using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.ConnectionString2))
                 {
-                    ClinicSettings.rsc = new System.Data.DataTable();
-                    da.Fill(ClinicSettings.rsc);
+                    ClinicSettings.dtDeadLost = new System.Data.DataTable();
+                    da.Fill(ClinicSettings.dtDeadLost);
                 }
             }
 
             internal static string GetDeadComment()
             {
-                if (ClinicSettings.rsc == null)
+                if (ClinicSettings.dtDeadLost == null)
                 {
-                    ClinicSettings.rsc = new System.Data.DataTable();
+                    ClinicSettings.dtDeadLost = new System.Data.DataTable();
                     using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.ConnectionString2))
                     {
-                        da.Fill(ClinicSettings.rsc);
+                        da.Fill(ClinicSettings.dtDeadLost);
                     }
                 }
 
                 // Throws when the table is empty; only the first row's comment is used.
-                return System.Convert.ToString(ClinicSettings.rsc.Rows[0]["COMMENT_DEAD"]);
+                return System.Convert.ToString(ClinicSettings.dtDeadLost.Rows[0]["COMMENT_DEAD"]);
             }
 
             internal static string GetLostComment()
             {
-                if (ClinicSettings.rsc == null)
+                if (ClinicSettings.dtDeadLost == null)
                 {
-                    ClinicSettings.rsc = new System.Data.DataTable();
+                    ClinicSettings.dtDeadLost = new System.Data.DataTable();
                     using (System.Data.SqlClient.SqlDataAdapter da = new System.Data.SqlClient.SqlDataAdapter((string)global::g.kk.ypv() + ac.MST_DEAD_LOST, ac.ConnectionString2))
                     {
-                        da.Fill(ClinicSettings.rsc);
+                        da.Fill(ClinicSettings.dtDeadLost);
                     }
                 }
 
-                return System.Convert.ToString(ClinicSettings.rsc.Rows[0]["COMMENT_LOST"]);
+                return System.Convert.ToString(ClinicSettings.dtDeadLost.Rows[0]["COMMENT_LOST"]);
             }
 
             /// <summary>

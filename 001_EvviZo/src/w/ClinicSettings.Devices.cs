@@ -32,7 +32,7 @@ namespace w
         }
 
         // The card printer (ac.py for the ABS1231 reader/printer).
-        internal static string xiw()
+        internal static string GetRewritePrinterType()
         {
             return RewriteCornerValue(ac.COL_RW_PRT_TYPE, "");
         }
@@ -44,26 +44,26 @@ namespace w
         }
 
         // Kind of white card: 0, 1 or 2.
-        internal static int rtf()
+        internal static int GetRewriteWhiteCardKind()
         {
             return Conversions.ToInteger(RewriteCornerValue(ac.COL_RW_CARD_KIND, "0"));
         }
 
         // Character replacements for the chip number ("ab,cd": a becomes b, c becomes d).
-        internal static string xjd()
+        internal static string GetRewriteNameReplace()
         {
             return RewriteCornerValue(ac.COL_RW_NAME_EX, "");
         }
 
         // What the card prints (the layouts DialogRewriteRW.set_show_sttyp knows).
-        internal static string xjb()
+        internal static string GetRewritePrintInfo()
         {
             return RewriteCornerValue(ac.COL_RW_PRINT_INFO, "");
         }
 
         // Serial settings of the card unit, read before it is opened: the port ("COMn") this PC
         // keeps beside the cash drawer's, the line settings the master program's card test uses.
-        internal static void xju()
+        internal static void SetRewriteComPara()
         {
             string port = EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_REWRITE, "");
             port = port.ToUpper().Replace("COM", "");
@@ -80,7 +80,7 @@ namespace w
         // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.
         internal static int DeviceMode()
         {
-            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(m_strNdRegGroup, Conversions.ToString(global::g.kk.goca()), "0"));
         }
 
         internal static int PrimaryDeviceMode()
@@ -90,13 +90,13 @@ namespace w
 
         internal static int SecondaryDeviceMode()
         {
-            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(m_strNdRegGroup, Conversions.ToString(global::g.kk.gocb()), "0"));
         }
 
         // Days of calling history the main window lists.
         internal static int HistoryDays()
         {
-            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(m_strNdRegGroup, Conversions.ToString(global::g.kk.gocc()), "0"));
         }
     }
 }

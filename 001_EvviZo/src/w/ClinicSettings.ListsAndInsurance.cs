@@ -142,7 +142,7 @@ namespace w
         public static List<string[]> GetBloodEvalList()
         {
             List<string[]> ret_list = new List<string[]>();
-            foreach (DataRow row in rrs.Rows)
+            foreach (DataRow row in dtBloodEval.Rows)
             {
                 ret_list.Add(new string[] { Conversions.ToString( row[ac.COL_EVAL_ANNO]), Conversions.ToString( row[ac.COL_EVAL])});
             }
@@ -157,7 +157,7 @@ namespace w
         public static List<string> GetBloodFindingList()
         {
             List<string> ret_list = new List<string>();
-            foreach (DataRow row in rrt.Rows)
+            foreach (DataRow row in dtBloodFinding.Rows)
             {
                 ret_list.Add( Conversions.ToString( row[ac.COL_FINDING]));
             }
@@ -202,7 +202,7 @@ namespace w
         /// <remarks></remarks>
         internal static bool IsUsePostcard()
         {
-            return Conversions.ToBoolean(rrb.Rows[0][ac.COL_POST_PRINT_FLG]);
+            return Conversions.ToBoolean(dtPostcardSetting.Rows[0][ac.COL_POST_PRINT_FLG]);
         }
 
         /// <summary>
@@ -386,7 +386,7 @@ namespace w
                 // Takes the first matching row and converts its insurer id to an integer and back,
                 // so a value with no matching row throws instead of returning empty. Null or empty
                 // input returns an empty string without a lookup.
-                ret = Conversions.ToString(Conversions.ToInteger((rrv.Select(ac.COL_DEC_ID + " = '" + value + "'")[0])[ac.COL_INS_ID]));
+                ret = Conversions.ToString(Conversions.ToInteger((dtInsPlan.Select(ac.COL_DEC_ID + " = '" + value + "'")[0])[ac.COL_INS_ID]));
             }
 
             return ret;
@@ -402,11 +402,11 @@ namespace w
         {
             // Both tables are loaded on demand because the filters below read them directly and
             // would fail on null.
-            if (rru == null)
+            if (dtInsInfo == null)
             {
                 LoadInsInfo();
             }
-            if (rrv == null)
+            if (dtInsPlan == null)
             {
                 LoadInsPlan();
             }
@@ -417,13 +417,13 @@ namespace w
             // numeric; otherwise the result stays false.
             if (Versioned.IsNumeric(ins_id))
             {
-                DataRow[] ins_rows = rru.Select(ac.COL_INS_ID + " = " + ins_id);
+                DataRow[] ins_rows = dtInsInfo.Select(ac.COL_INS_ID + " = " + ins_id);
                 // Web approval must be on for the insurer first; only then does the plan's own
                 // cooperate flag decide, and a plan with no row stays false.
                 if (ins_rows.Length > 0 && Conversions.ToBoolean(ins_rows[0][ac.COL_WEB_APP]))
                 {
                     ins_rows = null;
-                    ins_rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + plan_code + "'");
+                    ins_rows = dtInsPlan.Select(ac.COL_PLAN_CODE + " = '" + plan_code + "'");
                     if (ins_rows.Length > 0)
                     {
                         use = Conversions.ToBoolean(ins_rows[0][ac.COL_COOPERATE]);
@@ -441,11 +441,11 @@ namespace w
         /// <remarks></remarks>
         internal static string GetInsInfoFromPlanCode(string plan_code)
         {
-            if (rru == null)
+            if (dtInsInfo == null)
             {
                 LoadInsInfo();
             }
-            if (rrv == null)
+            if (dtInsPlan == null)
             {
                 LoadInsPlan();
             }
@@ -456,7 +456,7 @@ namespace w
             // in the column also gives an empty string.
             if (Versioned.IsNumeric(ins_id))
             {
-                DataRow[] ins_rows = rru.Select(ac.COL_INS_ID + " = " + ins_id);
+                DataRow[] ins_rows = dtInsInfo.Select(ac.COL_INS_ID + " = " + ins_id);
                 if (ins_rows.Length > 0)
                 {
                     if (!Information.IsDBNull(ins_rows[0][(string)global::g.kk.aaie()]))
@@ -550,7 +550,7 @@ namespace w
 
             // Reads the first row for insurer id 1 with no length check, so a missing row throws.
             // When the send-info flag is off the block is empty.
-            if (Conversions.ToBoolean( rru.Select(ac.COL_INS_ID + " = " + Conversions.ToString(1))[0][ac.COL_SEND_INFO]))
+            if (Conversions.ToBoolean( dtInsInfo.Select(ac.COL_INS_ID + " = " + Conversions.ToString(1))[0][ac.COL_SEND_INFO]))
             {
                 // The block is framed by the BRK1 separator line above and below the clinic name,
                 // address and phone number.
@@ -680,7 +680,7 @@ namespace w
 
             // Same block as the other insurer text, but for insurer id 3; a missing row throws
             // here too.
-            if (Conversions.ToBoolean( rru.Select(ac.COL_INS_ID + " = " + Conversions.ToString(3))[0][ac.COL_SEND_INFO]))
+            if (Conversions.ToBoolean( dtInsInfo.Select(ac.COL_INS_ID + " = " + Conversions.ToString(3))[0][ac.COL_SEND_INFO]))
             {
                 ret += "　 *　動物病院情報" + Constants.vbCrLf;
                 ret += ac.BRK1;
@@ -770,14 +770,14 @@ namespace w
         internal static bool IsShowPetShopMenu()
         {
             // Only the insurer table is needed here, so only it is loaded on demand.
-            if (rru == null)
+            if (dtInsInfo == null)
             {
                 LoadInsInfo();
             }
             // 保険契約情報がなければどっちにしてもFalse
             bool ret = false;
             // True as soon as any insurer has web approval on; an empty table gives false.
-            foreach (DataRow row in rru.Rows)
+            foreach (DataRow row in dtInsInfo.Rows)
             {
                 if ( Conversions.ToBoolean( row[ac.COL_WEB_APP]))
                 {
@@ -833,12 +833,12 @@ namespace w
         {
             // A fresh table replaces any earlier one each time, so calling this again reloads from
             // the database.
-            rrw = new DataTable();
+            dtCheetsSeq = new DataTable();
 
             string sql = ac.ASTERISK + ac.MST_INS + (string)global::g.kk.aahi() + ac.MST_INS_PLAN + (string)global::g.kk.aahj();
             using (SqlDataAdapter adp_chetes_seq = new SqlDataAdapter(sql, ac.ConnectionString2))
             {
-                adp_chetes_seq.Fill(rrw);
+                adp_chetes_seq.Fill(dtCheetsSeq);
             }
         }
 
@@ -852,7 +852,7 @@ namespace w
         {
             // Loaded on first use; a null code is turned into an empty string so the filter text
             // stays valid, and no matching row returns an empty message.
-            if (rrw == null)
+            if (dtCheetsSeq == null)
             {
                 LoadCheetsSeq();
             }
@@ -862,7 +862,7 @@ namespace w
             }
 
             string msg = "";
-            DataRow[] rows = rrw.Select(ac.COL_PLAN_CODE + " = '" + seq_no + "'");
+            DataRow[] rows = dtCheetsSeq.Select(ac.COL_PLAN_CODE + " = '" + seq_no + "'");
             if (rows.Length > 0)
             {
                 msg = Conversions.ToString( rows[0][ac.COL_MSG]);
@@ -880,7 +880,7 @@ namespace w
         {
             // Same lookup as the message text, but returns the print column; no match gives an
             // empty string.
-            if (rrw == null)
+            if (dtCheetsSeq == null)
             {
                 LoadCheetsSeq();
             }
@@ -890,7 +890,7 @@ namespace w
             }
 
             string prt = "";
-            DataRow[] rows = rrw.Select(ac.COL_PLAN_CODE + " = '" + seq_no + "'");
+            DataRow[] rows = dtCheetsSeq.Select(ac.COL_PLAN_CODE + " = '" + seq_no + "'");
             if (rows.Length > 0)
             {
                 prt = Conversions.ToString( rows[0][ac.COL_PRT_MSG]);
@@ -932,9 +932,9 @@ namespace w
                 // Reloaded first so the database flag reflects the current row; the first row is
                 // read, so an empty table throws and the result becomes false.
                 LoadNdFromDB();
-                proc_ndb =  Conversions.ToBoolean( rrx.Rows[0][ac.COL_IS_DB_RESET]);
+                proc_ndb =  Conversions.ToBoolean( dtNd.Rows[0][ac.COL_IS_DB_RESET]);
 
-                string str_proc = EtcFunction.GetRegValue(rry, "ND_DBRESET", "");
+                string str_proc = EtcFunction.GetRegValue(m_strNdRegGroup, "ND_DBRESET", "");
                 // A registry value equal to ON forces a reset even when the database flag is off.
                 if (string.Compare(str_proc, ac.ON, false) == 0)
                 {
@@ -955,7 +955,7 @@ namespace w
 
                     // Clearing the registry value last means a failure above leaves it set, so the
                     // reset is retried on the next call.
-                    EtcFunction.SetRegValue(rry, "ND_DBRESET", "");
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "ND_DBRESET", "");
                 }
             }
             catch (Exception ex)
@@ -977,7 +977,7 @@ namespace w
         internal static string GetClinicChainStr()
         {
             // リストの取得
-            string str_clin_chain = EtcFunction.GetRegValue(rry, "CHAIN_STR", "");
+            string str_clin_chain = EtcFunction.GetRegValue(m_strNdRegGroup, "CHAIN_STR", "");
             return str_clin_chain;
         }
 
@@ -989,7 +989,7 @@ namespace w
         internal static int GetNdSinaiRetry()
         {
             // リストの取得
-            int str_sinai_retry = Conversions.ToInteger( EtcFunction.GetRegValue(rry, "SINAI_RETRY", Conversions.ToString(0x1e)));
+            int str_sinai_retry = Conversions.ToInteger( EtcFunction.GetRegValue(m_strNdRegGroup, "SINAI_RETRY", Conversions.ToString(0x1e)));
             return str_sinai_retry;
         }
 
@@ -1001,7 +1001,7 @@ namespace w
         internal static int GetNdSinaiTimeout()
         {
             // リストの取得
-            int str_sinai_timeout = Conversions.ToInteger( EtcFunction.GetRegValue(rry, "SINAI_TIMEOUT", Conversions.ToString(10)));
+            int str_sinai_timeout = Conversions.ToInteger( EtcFunction.GetRegValue(m_strNdRegGroup, "SINAI_TIMEOUT", Conversions.ToString(10)));
             return str_sinai_timeout;
         }
 
@@ -1012,7 +1012,7 @@ namespace w
         /// <remarks></remarks>
         internal static int GetNdOptionValue()
         {
-            int option_value = Conversions.ToInteger( EtcFunction.GetRegValue(rry, (string)global::g.kk.aagp(), (string)global::g.kk.zag()));
+            int option_value = Conversions.ToInteger( EtcFunction.GetRegValue(m_strNdRegGroup, (string)global::g.kk.aagp(), (string)global::g.kk.zag()));
             return option_value;
         }
 
@@ -1029,11 +1029,11 @@ namespace w
 
             try
             {
-                if (rrx == null)
+                if (dtNd == null)
                 {
                     LoadNdFromDB();
                 }
-                str_npt_cnt =  Conversions.ToInteger( rrx.Rows[0][ac.COL_NONEPRT_COUNT]);
+                str_npt_cnt =  Conversions.ToInteger( dtNd.Rows[0][ac.COL_NONEPRT_COUNT]);
             }
             catch (Exception ex)
             {
@@ -1067,9 +1067,9 @@ namespace w
                 try
                 {
                     LoadNdFromDB();
-                    ret_val =  Conversions.ToInteger( rrx.Rows[0][ac.COL_APP_BINDINGS]);
+                    ret_val =  Conversions.ToInteger( dtNd.Rows[0][ac.COL_APP_BINDINGS]);
 
-                    val_adb = EtcFunction.GetRegValue(rry, "ND_BINDINGS", "");
+                    val_adb = EtcFunction.GetRegValue(m_strNdRegGroup, "ND_BINDINGS", "");
                     // Only a non-empty numeric registry value is applied; it overrides the
                     // database value and is then written back to it.
                     if (!(string.Compare(val_adb, "", false) == 0) && Versioned.IsNumeric(val_adb))
@@ -1093,7 +1093,7 @@ namespace w
 
                         // The registry value is cleared after the update and reload, so the same
                         // value is not applied again on the next call.
-                        EtcFunction.SetRegValue(rry, "ND_BINDINGS", "");
+                        EtcFunction.SetRegValue(m_strNdRegGroup, "ND_BINDINGS", "");
                     }
                 }
                 catch (Exception ex)
@@ -1116,7 +1116,7 @@ namespace w
         internal static string GetJavaScriptSwitch()
         {
             // リストの取得
-            string str_def_js = EtcFunction.GetRegValue(rry, "BND_JAVA", "");
+            string str_def_js = EtcFunction.GetRegValue(m_strNdRegGroup, "BND_JAVA", "");
 
             //コンフィグにセットされていなければ許可しない。
             if (!str_def_js.StartsWith("//"))
@@ -1136,7 +1136,7 @@ namespace w
         {
 
             // リストの取得
-            string str_def_js = EtcFunction.GetRegValue(rry, "BND_APTIO", "");
+            string str_def_js = EtcFunction.GetRegValue(m_strNdRegGroup, "BND_APTIO", "");
 
             //コンフィグにセットされていなければ許可しない。
             if (!str_def_js.StartsWith("//"))
@@ -1168,27 +1168,27 @@ namespace w
                     DataRow dr_nd = tbl_nd.Rows[0];
 
                     // 動物病院チェーン文字列
-                    EtcFunction.SetRegValue(rry, "CHAIN_STR", Conversions.ToString( dr_nd["CHAIN_STR"]));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "CHAIN_STR", Conversions.ToString( dr_nd["CHAIN_STR"]));
 
                     // Some keys are copied from the main registry key with a default, others are
                     // taken from the database row, so this registry area mirrors both sources.
-                    EtcFunction.SetRegValue(rry, ac.IN_APP_RGT, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_RGT, ac.DEF_IN_APP_RGT));
-                    EtcFunction.SetRegValue(rry, ac.IN_APP_RETRY, Conversions.ToString( dr_nd[ac.COL_RETRY]));
-                    EtcFunction.SetRegValue(rry, ac.IN_APP_TIMEOUT, Conversions.ToString( dr_nd[ac.COL_TIMEOUT]));
-                    EtcFunction.SetRegValue(rry, ac.IN_APP_CHETES, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHETES, ac.DEF_IN_APP_CHETES));
-                    EtcFunction.SetRegValue(rry, ac.IN_APP_CHT_SEQ, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHT_SEQ, (string)global::g.kk.aago()));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_RGT, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_RGT, ac.DEF_IN_APP_RGT));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_RETRY, Conversions.ToString( dr_nd[ac.COL_RETRY]));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_TIMEOUT, Conversions.ToString( dr_nd[ac.COL_TIMEOUT]));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_CHETES, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHETES, ac.DEF_IN_APP_CHETES));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_CHT_SEQ, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHT_SEQ, (string)global::g.kk.aago()));
 
-                    EtcFunction.SetRegValue(rry, (string)global::g.kk.aagp(), Conversions.ToString( dr_nd[(string)global::g.kk.aagq()]));
-                    EtcFunction.SetRegValue(rry, "NPT_CNT", Conversions.ToString( dr_nd[ac.COL_NONEPRT_COUNT]));
-                    EtcFunction.SetRegValue(rry, "BND_JAVA", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagu(), ""));
-                    EtcFunction.SetRegValue(rry, "BND_APTIO", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagw(), ""));
-                    EtcFunction.SetRegValue(rry, "ND_BINDINGS", Conversions.ToString( dr_nd[ac.COL_APP_BINDINGS]));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, (string)global::g.kk.aagp(), Conversions.ToString( dr_nd[(string)global::g.kk.aagq()]));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "NPT_CNT", Conversions.ToString( dr_nd[ac.COL_NONEPRT_COUNT]));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "BND_JAVA", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagu(), ""));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "BND_APTIO", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagw(), ""));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "ND_BINDINGS", Conversions.ToString( dr_nd[ac.COL_APP_BINDINGS]));
 
                     // The polite-check flag is written as "1" when the database reset flag is on;
                     // IsPoliteMode only treats exactly "1" as enabled.
-                    EtcFunction.SetRegValue(rry, "PLT_CHEK", (Conversions.ToBoolean(dr_nd[ac.COL_IS_DB_RESET]) ? "1" : (string)global::g.kk.ylh()));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, "PLT_CHEK", (Conversions.ToBoolean(dr_nd[ac.COL_IS_DB_RESET]) ? "1" : (string)global::g.kk.ylh()));
 
-                    EtcFunction.SetRegValue(rry, (string)global::g.kk.aaga(), (Conversions.ToBoolean(dr_nd[(string)global::g.kk.aaha()]) ? "1" : (string)global::g.kk.ylh()));
+                    EtcFunction.SetRegValue(m_strNdRegGroup, (string)global::g.kk.aaga(), (Conversions.ToBoolean(dr_nd[(string)global::g.kk.aaha()]) ? "1" : (string)global::g.kk.ylh()));
                 }
             }
             catch (Exception ex)
@@ -1211,7 +1211,7 @@ namespace w
             // missing or empty, so an existing value is never refreshed here.
             if (EtcFunction.IsServerPC())
             {
-                string reg_path = ac.REG_PATH + (string)global::g.kk.xpx() + rry;
+                string reg_path = ac.REG_PATH + (string)global::g.kk.xpx() + m_strNdRegGroup;
                 object reg_val = Registry.GetValue(reg_path, "PLT_CHEK", "");
                 if (reg_val == null || string.Compare(Conversions.ToString(reg_val), "", false) == 0)
                 {
@@ -1220,7 +1220,7 @@ namespace w
             }
 
             // リストの取得
-            string str_is_nd = EtcFunction.GetRegValue(rry, "PLT_CHEK", "");
+            string str_is_nd = EtcFunction.GetRegValue(m_strNdRegGroup, "PLT_CHEK", "");
 
             // Any value other than exactly "1", including empty, means off.
             return string.Compare(str_is_nd, "1", false) == 0;
@@ -1233,7 +1233,7 @@ namespace w
         /// <remarks></remarks>
         internal static bool IsNdOptionOn()
         {
-            string str_is_on = EtcFunction.GetRegValue(rry, (string)global::g.kk.aaga(), "");
+            string str_is_on = EtcFunction.GetRegValue(m_strNdRegGroup, (string)global::g.kk.aaga(), "");
 
             // Only exactly "1" counts as on; a missing value reads as empty and means off.
             return string.Compare(str_is_on, "1", false) == 0;
@@ -1275,12 +1275,12 @@ namespace w
         /// <remarks></remarks>
         internal static void LoadUserFlagFromDB()
         {
-            rsa = new DataTable();
+            dtUserFlag = new DataTable();
 
             string sql = Conversions.ToString(ac.ASTERISK) + ac.MST_USER_FLAG;
             using (SqlDataAdapter adp_usr_flg = new SqlDataAdapter(sql, ac.ConnectionString2))
             {
-                adp_usr_flg.Fill(rsa);
+                adp_usr_flg.Fill(dtUserFlag);
             }
         }
 
@@ -1291,7 +1291,7 @@ namespace w
         /// <remarks></remarks>
         internal static bool[] GetKinsiFlg()
         {
-            if (rsa == null)
+            if (dtUserFlag == null)
             {
                 LoadUserFlagFromDB();
             }
@@ -1300,9 +1300,9 @@ namespace w
 
             // With no user-flag row both features are reported as not forbidden. The array order
             // is the second price flag, then the P price flag.
-            if (rsa.Rows.Count > 0)
+            if (dtUserFlag.Rows.Count > 0)
             {
-                DataRow row = rsa.Rows[0];
+                DataRow row = dtUserFlag.Rows[0];
                 ret = new bool[] { Conversions.ToBoolean(row[ac.COL_KINSI_PRICE_2]), Conversions.ToBoolean(row[ac.COL_KINSI_P_PRICE]) };
             }
             else
@@ -1319,16 +1319,16 @@ namespace w
         /// <returns></returns>
         internal static string GetPcCode()
         {
-            if (rsa == null)
+            if (dtUserFlag == null)
             {
                 LoadUserFlagFromDB();
             }
 
             string ret;
             // An empty table gives an empty code rather than throwing.
-            if (rsa.Rows.Count != 0)
+            if (dtUserFlag.Rows.Count != 0)
             {
-                ret = Conversions.ToString(rsa.Rows[0]["PC_CODE"]);
+                ret = Conversions.ToString(dtUserFlag.Rows[0]["PC_CODE"]);
             }
             else
             {
@@ -1344,16 +1344,16 @@ namespace w
         /// <returns></returns>
         internal static string GetClinicCode()
         {
-            if (rsa == null)
+            if (dtUserFlag == null)
             {
                 LoadUserFlagFromDB();
             }
 
             string ret;
             // An empty table gives an empty code rather than throwing.
-            if (rsa.Rows.Count != 0)
+            if (dtUserFlag.Rows.Count != 0)
             {
-                ret = Conversions.ToString(rsa.Rows[0]["CLN_CODE"]);
+                ret = Conversions.ToString(dtUserFlag.Rows[0]["CLN_CODE"]);
             }
             else
             {
@@ -1433,7 +1433,7 @@ namespace w
             {
                 // The result is the inverse of the valid flag for condition 4; a missing row, null
                 // table or unconvertible value leaves mixing on.
-                ret = !Conversions.ToBoolean((rsb.Select(ac.COL_COND_ID + " = 4"))[0][ac.COL_COND_VALID]);
+                ret = !Conversions.ToBoolean((dtSysCoordinate.Select(ac.COL_COND_ID + " = 4"))[0][ac.COL_COND_VALID]);
             }
             catch (Exception ex)
             {

@@ -33,8 +33,8 @@ namespace w
             return GetStaffs();
         }
 
-        // Insurer (y) and plan (rsy) names of an insurance plan code.
-        internal static string y(string plan_code)
+        // Insurer (GetInsCorpName) and plan (GetInsPlanName) names of an insurance plan code.
+        internal static string GetInsCorpName(string plan_code)
         {
             if (string.IsNullOrEmpty(plan_code))
             {
@@ -43,17 +43,17 @@ namespace w
             return GetInsInfoFromPlanCode(plan_code);
         }
 
-        internal static string rsy(string plan_code)
+        internal static string GetInsPlanName(string plan_code)
         {
             if (string.IsNullOrEmpty(plan_code))
             {
                 return "";
             }
-            if (rrv == null)
+            if (dtInsPlan == null)
             {
                 LoadInsPlan();
             }
-            DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
+            DataRow[] rows = dtInsPlan.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
             if (rows.Length == 0 || Information.IsDBNull(rows[0][ac.COL_PLAN_NAME]))
             {
                 return "";

@@ -4,11 +4,11 @@ namespace w
 	// The comments name the callers.
 	internal static partial class ClinicSettings
 	{
-		// The e-karte screen (FormConsultHistory): rsw is set when the masters changed since the karte last read them
-		// (xkw checks; the karte clears it after reloading).
-		internal static bool rsw;
+		// The e-karte screen (FormConsultHistory): m_blnMastersChanged is set when the masters changed since the karte last read them
+		// (CheckMastersChanged checks; the karte clears it after reloading).
+		internal static bool m_blnMastersChanged;
 
-		internal static void xkw()
+		internal static void CheckMastersChanged()
 		{
 			throw new System.NotSupportedException("w.ag.xkw");
 		}
@@ -49,7 +49,7 @@ namespace w
 			throw new System.NotSupportedException("w.ag.W");
 		}
 
-		// FormAccount.wnf (a setting checked with xjs)
+		// FormAccount.wnf (a setting checked with IsUseCardReaderF4)
 		internal static bool xka()
 		{
 			throw new System.NotSupportedException("w.ag.xka");

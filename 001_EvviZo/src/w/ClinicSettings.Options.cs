@@ -5,36 +5,36 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace w
 {
     // The option switches and settings the screens read, in the shape of their siblings in ag: those of the
-    // settings text (OptionOn, t) and the flag columns of the clinic option row.
+    // settings text (OptionOn, GetSettingValue) and the flag columns of the clinic option row.
     internal static partial class ClinicSettings
     {
         // EPARK reception list instead of the plain visitor list.
-        internal static bool xje()
+        internal static bool IsUseEparkReception()
         {
             return OptionOn((string)global::g.kk.gzqb());
         }
 
         // すごだせCR連携
-        internal static bool xis()
+        internal static bool IsUseSugodaseCR()
         {
             return OptionOn((string)global::g.kk.gzqc());
         }
 
         // ラボクオールCR連携
-        internal static bool xix()
+        internal static bool IsUseLaboQualCR()
         {
             return OptionOn((string)global::g.kk.gzqd());
         }
 
         // ペピイ連携
-        internal static bool xjc()
+        internal static bool IsUsePeppy()
         {
             return OptionOn((string)global::g.kk.gzqe());
         }
 
         private static bool OptionOn(string key)
         {
-            string text = t(key);
+            string text = GetSettingValue(key);
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -45,21 +45,21 @@ namespace w
         }
 
         // Print the chip number's second part after the first.
-        internal static bool xjt()
+        internal static bool IsChipNoTwoParts()
         {
             return OptionOn((string)global::g.kk.gtam());
         }
 
         // F4 starts the card-reader input tool on the customer screen.
-        internal static bool xjs()
+        internal static bool IsUseCardReaderF4()
         {
             return OptionOn((string)global::g.kk.gtaf());
         }
 
         // Export folder of the customer CSV (リージアス).
-        internal static string xjj()
+        internal static string GetCustCsvExportFolder()
         {
-            return t((string)global::g.kk.gtag());
+            return GetSettingValue((string)global::g.kk.gtag());
         }
 
         // VitaCR link: on when an output is set; 1 sends on a customer change.
@@ -89,22 +89,22 @@ namespace w
         }
 
         // Up/Down in the pet list scrolls without reloading the pet at each step.
-        internal static bool xku()
+        internal static bool IsPetListScrollOnly()
         {
             return OptionOn((string)global::g.kk.gtak());
         }
 
         // Customer numbers are numbered (their number of digits is limited).
-        internal static bool z()
+        internal static bool IsCustNoDigitLimited()
         {
             return OptionOn((string)global::g.kk.gtal());
         }
 
         // Time limit handed to the web connector of the online insurance requests.
-        internal static int xjl()
+        internal static int GetWebConnectorTimeLimit()
         {
             int number = 0;
-            string text = t((string)global::g.kk.gxbck()).Trim();
+            string text = GetSettingValue((string)global::g.kk.gxbck()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);

@@ -20,7 +20,7 @@ namespace w
         /// the first matching line wins. Returns an empty string when the settings text is empty,
         /// the key is not found, or the matching line has no separator.
         /// </summary>
-        private static string t(string key)
+        private static string GetSettingValue(string key)
         {
             string value = "";
             string settings = xkr();
@@ -33,7 +33,7 @@ namespace w
                     for (int index = 0; index < checked(items.Length); index++)
                     {
                         string line = items[index];
-                        // Unlike Q, c and E, any position counts as a match here, not just
+                        // Unlike GetSectionValue, GetKeyValue and GetRecordInfoSetting, any position counts as a match here, not just
                         // position zero, so comments or values that contain the key text can also
                         // match.
                         int keyPos = line.IndexOf(key, StringComparison.OrdinalIgnoreCase);
@@ -82,7 +82,7 @@ namespace w
         internal static string I()
         {
             string path = "";
-            string setting = t((string)global::g.kk.aabp());
+            string setting = GetSettingValue((string)global::g.kk.aabp());
             if (setting.StartsWith((string)global::g.kk.aabn()))
             {
                 if (global::w.EtcFunction.IsServerPC())
@@ -122,10 +122,10 @@ namespace w
         /// Same resolution as I(), but for the setting named by aabm(); a change to the placeholder
         /// or trailing-separator rules has to be made in both methods.
         /// </summary>
-        internal static string Y()
+        internal static string GetSalesExportFolder()
         {
             string path = "";
-            string setting = t((string)global::g.kk.aabm());
+            string setting = GetSettingValue((string)global::g.kk.aabm());
             if (setting.StartsWith((string)global::g.kk.aabn()))
             {
                 if (global::w.EtcFunction.IsServerPC())
@@ -156,7 +156,7 @@ namespace w
         /// Returns an integer setting that defaults to 4. Only the two exact texts zpy() and zpw()
         /// are accepted; any other value, including another number, leaves the default.
         /// </summary>
-        internal static int xiy()
+        internal static int GetSalesExportType()
         {
             int value = 4;
             string settings = xkr();
@@ -184,7 +184,7 @@ namespace w
                                     value = Conversions.ToInteger(text);
                                 }
                                 // The break is inside the separator branch, so a matching line
-                                // without a separator does not stop the scan, unlike in t().
+                                // without a separator does not stop the scan, unlike in GetSettingValue().
                                 break;
                             }
                         }
@@ -200,9 +200,9 @@ namespace w
             return result;
         }
 
-        internal static string n()
+        internal static string GetNumberPrefix()
         {
-            string value = t((string)global::g.kk.aabk());
+            string value = GetSettingValue((string)global::g.kk.aabk());
             return value;
         }
 
@@ -212,7 +212,7 @@ namespace w
         /// </summary>
         internal static bool xjn()
         {
-            string text = t((string)global::g.kk.aabj());
+            string text = GetSettingValue((string)global::g.kk.aabj());
             bool enabled = true;
             if (Operators.CompareString(text, "", false) == 0)
             {
@@ -249,7 +249,7 @@ namespace w
             }
             else
             {
-                string text = t((string)global::g.kk.aabh());
+                string text = GetSettingValue((string)global::g.kk.aabh());
                 bool enabled = false;
                 if (Operators.CompareString(text, "", false) == 0)
                 {
@@ -273,12 +273,12 @@ namespace w
         }
 
         /// <summary>
-        /// Same rule as xjn() for the aabf() key, but the value is trimmed first. t() already
+        /// Same rule as xjn() for the aabf() key, but the value is trimmed first. GetSettingValue() already
         /// trims, so the extra Trim has no effect on the result.
         /// </summary>
         internal static bool xjy()
         {
-            string text = t((string)global::g.kk.aabf());
+            string text = GetSettingValue((string)global::g.kk.aabf());
             text = text.Trim();
             bool enabled = true;
             if (Operators.CompareString(text, "", false) == 0)
@@ -305,12 +305,12 @@ namespace w
         /// Returns a count in the range 1 to 16 inclusive. Empty, non-numeric or out-of-range text
         /// gives 16; for example "0" or "17" give 16, and "8" gives 8.
         /// </summary>
-        internal static int xjg()
+        internal static int GetNumberLength()
         {
             int count = 16;
             try
             {
-                string text = Conversions.ToString(t((string)global::g.kk.aabe())).Trim();
+                string text = Conversions.ToString(GetSettingValue((string)global::g.kk.aabe())).Trim();
                 if (Operators.CompareString(text, "", false) == 0 ||
                     Versioned.IsNumeric(text) == false)
                 {
@@ -341,12 +341,12 @@ namespace w
             return result;
         }
 
-        internal static string k()
+        internal static string GetNumberPrefixList()
         {
             string value = "";
             try
             {
-                string text = t((string)global::g.kk.aabd());
+                string text = GetSettingValue((string)global::g.kk.aabd());
                 if (Operators.CompareString(text, "", false) != 0)
                 {
                     value = text;
@@ -432,13 +432,13 @@ namespace w
 
         /// <summary>
         /// Maps the colour name stored under the given section and key to a Color. Names that are
-        /// missing or not recognised fall back to red. xiv() below repeats the same table for
+        /// missing or not recognised fall back to red. GetEstimateHighlightColor() below repeats the same table for
         /// another section, so both need the same changes.
         /// </summary>
-        internal static Color xja()
+        internal static Color GetHighlightColor()
         {
             Color color = Color.Red;
-            string name = Q((string)global::g.kk.aabb(), (string)global::g.kk.aaaw());
+            string name = GetSectionValue((string)global::g.kk.aabb(), (string)global::g.kk.aaaw());
             if (Operators.CompareString(name, (string)global::g.kk.aaax(), false) == 0)
             {
                 color = Color.Black;
@@ -463,10 +463,10 @@ namespace w
             return result;
         }
 
-        internal static Color xiv()
+        internal static Color GetEstimateHighlightColor()
         {
             Color color = Color.Red;
-            string name = Q((string)global::g.kk.aaav(), (string)global::g.kk.aaaw());
+            string name = GetSectionValue((string)global::g.kk.aaav(), (string)global::g.kk.aaaw());
             if (Operators.CompareString(name, (string)global::g.kk.aaax(), false) == 0)
             {
                 color = Color.Black;
@@ -492,13 +492,13 @@ namespace w
         }
 
         /// <summary>
-        /// Looks up a key within one section returned by M(). Unlike t(), the key must start the
+        /// Looks up a key within one section returned by GetSectionText(). Unlike GetSettingValue(), the key must start the
         /// line, which avoids matching a key that only appears inside another line.
         /// </summary>
-        private static string Q(string section, string key)
+        private static string GetSectionValue(string section, string key)
         {
             string value = "";
-            string body = M(section);
+            string body = GetSectionText(section);
             
 			if (Operators.CompareString(body, "", false) != 0)
             {
@@ -545,7 +545,7 @@ namespace w
         /// missing. Collection stops at the next line that starts with zjk(), and blank lines and
         /// lines starting with yqa() are skipped.
         /// </summary>
-        internal static string M(string section)
+        internal static string GetSectionText(string section)
         {
             string body = "";
             if (section.StartsWith((string)global::g.kk.zjk()) == false)
@@ -617,10 +617,10 @@ namespace w
         }
 
         /// <summary>
-        /// Same key lookup as Q(), but on text the caller supplies. The middle parameter is never
+        /// Same key lookup as GetSectionValue(), but on text the caller supplies. The middle parameter is never
         /// read.
         /// </summary>
-        internal static string c(string text, string unused, string key)
+        internal static string GetKeyValue(string text, string unused, string key)
         {
             string value = "";
             if (Operators.CompareString(text, "", false) != 0)
@@ -712,33 +712,33 @@ namespace w
         }
 
         /// <summary>
-        /// Loads the cached section into ClinicSettings.rss on first use. After that, a null check alone
+        /// Loads the cached section into ClinicSettings.m_strRecordInfoSettings on first use. After that, a null check alone
         /// decides whether to reload, so an empty string cached after a failed read is not retried.
         /// </summary>
-        internal static bool xkh()
+        internal static bool IsUseRecordInfoFile()
         {
-            if (ClinicSettings.rss == null)
+            if (ClinicSettings.m_strRecordInfoSettings == null)
             {
-                xkt();
+                LoadRecordInfoSettings();
             }
-            bool enabled = Operators.CompareString(E((string)global::g.kk.aaal()).ToLower(), (string)global::g.kk.aaam(), false) == 0;
+            bool enabled = Operators.CompareString(GetRecordInfoSetting((string)global::g.kk.aaal()).ToLower(), (string)global::g.kk.aaam(), false) == 0;
             bool result = enabled;
             return result;
         }
 
-        internal static void xkt()
+        internal static void LoadRecordInfoSettings()
         {
-            r(ClinicSettings.rsr);
+            LoadSettingSection(ClinicSettings.m_strRecordInfoSection);
         }
 
         /// <summary>
-        /// Fills ClinicSettings.rss with the lines of the given section, using the same rules as M(). ClinicSettings.rss is
+        /// Fills ClinicSettings.m_strRecordInfoSettings with the lines of the given section, using the same rules as GetSectionText(). ClinicSettings.m_strRecordInfoSettings is
         /// set to an empty string at the start, so a failure leaves it empty rather than null, and
         /// the data is not reloaded later.
         /// </summary>
-        private static void r(string section)
+        private static void LoadSettingSection(string section)
         {
-            ClinicSettings.rss = "";
+            ClinicSettings.m_strRecordInfoSettings = "";
             if (section.StartsWith((string)global::g.kk.zjk()) == false)
             {
                 section = (string)global::g.kk.zjk() + section;
@@ -778,7 +778,7 @@ namespace w
             }
             if (Operators.CompareString(settings, "", false) == 0)
             {
-                ClinicSettings.rss = "";
+                ClinicSettings.m_strRecordInfoSettings = "";
             }
             else
             {
@@ -799,26 +799,26 @@ namespace w
                         {
                             continue;
                         }
-                        ClinicSettings.rss = ClinicSettings.rss + line + (string)global::g.kk.ypq();
+                        ClinicSettings.m_strRecordInfoSettings = ClinicSettings.m_strRecordInfoSettings + line + (string)global::g.kk.ypq();
                     }
                 }
                 else
                 {
-                    ClinicSettings.rss = "";
+                    ClinicSettings.m_strRecordInfoSettings = "";
                 }
             }
         }
 
         /// <summary>
-        /// Key lookup within the cached ClinicSettings.rss. The caller must have filled the cache first, as
-        /// xkh() does; otherwise an empty string is returned.
+        /// Key lookup within the cached ClinicSettings.m_strRecordInfoSettings. The caller must have filled the cache first, as
+        /// IsUseRecordInfoFile() does; otherwise an empty string is returned.
         /// </summary>
-        internal static string E(string key)
+        internal static string GetRecordInfoSetting(string key)
         {
             string value = "";
-            if (Operators.CompareString(ClinicSettings.rss, "", false) != 0)
+            if (Operators.CompareString(ClinicSettings.m_strRecordInfoSettings, "", false) != 0)
             {
-                string[] lines = Strings.Split(ClinicSettings.rss, (string)global::g.kk.ypq(), -1, CompareMethod.Binary);
+                string[] lines = Strings.Split(ClinicSettings.m_strRecordInfoSettings, (string)global::g.kk.ypq(), -1, CompareMethod.Binary);
                 try
                 {
                     string[] items = lines;
@@ -857,7 +857,7 @@ namespace w
 
         /// <summary>
         /// Returns false at once for Light, Standard and Trial, before d() is consulted or the
-        /// table is loaded. Otherwise it reads a boolean column from the first row of ClinicSettings.rrx,
+        /// table is loaded. Otherwise it reads a boolean column from the first row of ClinicSettings.dtNd,
         /// loading it on first use. A missing row, a missing column or a null value gives false.
         /// </summary>
         internal static bool xkj()
@@ -874,11 +874,11 @@ namespace w
             {
                 try
                 {
-                    if (ClinicSettings.rrx == null)
+                    if (ClinicSettings.dtNd == null)
                     {
                         LoadNdFromDB();
                     }
-                    enabled = Conversions.ToBoolean(ClinicSettings.rrx.Rows[0][(string)global::g.kk.aaaj()]);
+                    enabled = Conversions.ToBoolean(ClinicSettings.dtNd.Rows[0][(string)global::g.kk.aaaj()]);
                 }
                 catch (Exception caught)
                 {
@@ -896,19 +896,19 @@ namespace w
         }
 
         /// <summary>
-        /// Reads one column from the first row of ClinicSettings.rrx. Any error, including an empty table,
+        /// Reads one column from the first row of ClinicSettings.dtNd. Any error, including an empty table,
         /// gives the ylh() default.
         /// </summary>
-        internal static string rth()
+        internal static string GetUdpPort()
         {
             string value = (string)global::g.kk.ylh();
             try
             {
-                if (ClinicSettings.rrx == null)
+                if (ClinicSettings.dtNd == null)
                 {
                     LoadNdFromDB();
                 }
-                value = Conversions.ToString(ClinicSettings.rrx.Rows[0][(string)global::g.kk.aaai()]);
+                value = Conversions.ToString(ClinicSettings.dtNd.Rows[0][(string)global::g.kk.aaai()]);
             }
             catch (Exception caught)
             {

@@ -127,51 +127,51 @@ namespace w
         {
             // The table is rebuilt on every call. The getters below load it only while it is still
             // null, so it is loaded once and then reused.
-            rsf = new DataTable();
+            dtConvertLANKind = new DataTable();
 
             SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.MST_GENERAL + ac.SP_SUFFIX, ac.ConnectionString2);
-            adapter.Fill(rsf);
+            adapter.Fill(dtConvertLANKind);
         }
 
         internal static string GetPrePrinterLanguage()
         {
-            if (rsf == null)
+            if (dtConvertLANKind == null)
                 LoadConvertLANKindData(); 
             // Only the first row is read. An empty table yields "" instead of throwing.
-            if (rsf.Rows.Count == 0)
+            if (dtConvertLANKind.Rows.Count == 0)
                 return "";
             else
-                return Convert.ToString(rsf.Rows[0]["PRE_PTLANG"]);
+                return Convert.ToString(dtConvertLANKind.Rows[0]["PRE_PTLANG"]);
         }
 
         internal static string GetReceVFMessageCaract()
         {
-            if (rsf == null)
+            if (dtConvertLANKind == null)
                 LoadConvertLANKindData(); 
-            if (rsf.Rows.Count == 0)
+            if (dtConvertLANKind.Rows.Count == 0)
                 return "";
             else
-                return Convert.ToString(rsf.Rows[0]["RECEVFMSG"]);
+                return Convert.ToString(dtConvertLANKind.Rows[0]["RECEVFMSG"]);
         }
         #endregion
 
         #region "SYSTEM COLOR"
         internal static void LoadSysColorData()
         {
-            rsg = new DataTable();
+            dtSysColor = new DataTable();
 
             SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.we + ac.SP_SUFFIX, ac.ConnectionString2);
-            adapter.Fill(rsg);
+            adapter.Fill(dtSysColor);
         }
 
         internal static string GetSysColorColorCd(int sort, string scrcd)
         {
             String ret = "";
-            if (rsg == null)
+            if (dtSysColor == null)
                 LoadSysColorData(); 
             // The filter is built by joining strings. A scrcd containing a single quote breaks the
             // expression, and Select throws.
-            DataRow[] drs = rsg.Select(@"SORT=" + Convert.ToString(sort) + " and SCRCD='" + scrcd + @"'");
+            DataRow[] drs = dtSysColor.Select(@"SORT=" + Convert.ToString(sort) + " and SCRCD='" + scrcd + @"'");
             if (drs.Length > 0)
                 ret = Convert.ToString(drs[0]["COLOR_CD"]);
             return ret;
@@ -179,9 +179,9 @@ namespace w
 
         internal static Color GetSysColorBackColor(int sort, string scrcd)
         {
-            if (rsg == null)
+            if (dtSysColor == null)
                 LoadSysColorData();
-            DataRow[] drs = rsg.Select(@"SORT=" + Convert.ToString(sort) + " and SCRCD='" + scrcd + @"'");
+            DataRow[] drs = dtSysColor.Select(@"SORT=" + Convert.ToString(sort) + " and SCRCD='" + scrcd + @"'");
             Color baseColor = Color.Transparent;
             if (drs.Length > 0)
             {
@@ -209,9 +209,9 @@ namespace w
         internal static string GetSysColorBackColorCd(int sort, string scrcd)
         {
             String ret = "";
-            if (rsg == null)
+            if (dtSysColor == null)
                 LoadSysColorData();
-            DataRow[] drs = rsg.Select(@"SORT=" + Convert.ToString(sort) + " and SCRCD='" + scrcd + @"'");
+            DataRow[] drs = dtSysColor.Select(@"SORT=" + Convert.ToString(sort) + " and SCRCD='" + scrcd + @"'");
             if (drs.Length > 0)
                 ret = Convert.ToString(drs[0]["BACKCOLOR_CD"]);
             return ret;
@@ -221,9 +221,9 @@ namespace w
         #region "LIMITED VALUE"
         internal static void LoadLmtData()
         {
-            // The table is replaced before loading. If loading fails, a warning is shown and rsh
+            // The table is replaced before loading. If loading fails, a warning is shown and dtLmt
             // stays an empty table, not null, so it is not reloaded later.
-            rsh = new DataTable();
+            dtLmt = new DataTable();
             try
             {
                 using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
@@ -231,7 +231,7 @@ namespace w
                     conn.Open();
                     SqlCommand comm = conn.CreateCommand();
                     comm.CommandText = ac.SP_PREFIX + ac.wy + " " + ac.w1 + (string)global::g.kk.aadb();
-                    rsh.Load(comm.ExecuteReader());
+                    dtLmt.Load(comm.ExecuteReader());
                 }
             }
             catch (Exception ex)
@@ -249,7 +249,7 @@ namespace w
         internal static string SetLmtData(int vfid, string vf_value)
         {
             string ret = "";
-            if (rsh == null)
+            if (dtLmt == null)
                 LoadLmtData();
             // Non-numeric input is not graded and returns "".
             if (!Information.IsNumeric(vf_value))
@@ -261,7 +261,7 @@ namespace w
                 int l_value = Convert.ToInt32(vf_value);
                 // [0] assumes a row of each limit type exists for vfid. A missing row throws
                 // IndexOutOfRange, and that is rethrown too.
-                DataRow dr_kaihi = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + " and " + ac.VFMNT_LIMITE_TYPE + "=" + "'" + ac.LMTTYPE_VFMENT_KAIHI + "'")[0];
+                DataRow dr_kaihi = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + " and " + ac.VFMNT_LIMITE_TYPE + "=" + "'" + ac.LMTTYPE_VFMENT_KAIHI + "'")[0];
                 int max_v = Convert.ToInt32(dr_kaihi[ac.VFMNT_LIMIT_VALUE]);
                 // Example: with a limit of 100, a value of 99 is an error. With OVER_FLG set, 100
                 // is an error too.
@@ -270,7 +270,7 @@ namespace w
                     ret = ac.LMT_STATE_ERROR;
                     return ret;
                 }
-                DataRow dr_syohin = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + " and " + ac.VFMNT_LIMITE_TYPE + "=" + "'" + ac.LMTTYPE_VFMENT_SYOHIN + "'")[0];
+                DataRow dr_syohin = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + " and " + ac.VFMNT_LIMITE_TYPE + "=" + "'" + ac.LMTTYPE_VFMENT_SYOHIN + "'")[0];
                 int max_val = Convert.ToInt32(dr_syohin[ac.VFMNT_LIMIT_VALUE2]);
                 int min_val = Convert.ToInt32(dr_syohin[ac.VFMNT_LIMIT_VALUE]);
                 // Both ends are inclusive. With a range of 10..20, both 10 and 20 give a warning.
@@ -279,7 +279,7 @@ namespace w
                     ret = ac.LMT_STATE_WARNING;
                     return ret;
                 }
-                DataRow dr_tuikaya = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + " and " + ac.VFMNT_LIMITE_TYPE + "=" + "'" + ac.LMTTYPE_VFMENT_TAIKA + "'")[0];
+                DataRow dr_tuikaya = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + " and " + ac.VFMNT_LIMITE_TYPE + "=" + "'" + ac.LMTTYPE_VFMENT_TAIKA + "'")[0];
                 int min_v1 = Convert.ToInt32(dr_tuikaya[ac.VFMNT_LIMIT_VALUE2]);
                 if (l_value > min_v1 || (Convert.ToBoolean(dr_tuikaya[ac.VFMNT_UNDER_FLG]) == true && l_value >= min_v1))
                 {
@@ -299,13 +299,13 @@ namespace w
         internal static bool GetLmtFlag(int vfid)
         {
             bool ret = false;
-            if (rsh == null)
+            if (dtLmt == null)
                 LoadLmtData();
             try
             {
                 // The filter relies on ac.VFMNT_VF_ID ending in the comparison operator, because
                 // only the number is appended to it.
-                DataRow[] drs = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid));
+                DataRow[] drs = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid));
                 if (drs.Length > 0)
                     ret = Convert.ToBoolean(drs[0][(string)global::g.kk.aacp()]);
             }
@@ -319,11 +319,11 @@ namespace w
         internal static string GetLmtText(int vfid)
         {
             string ret = "";
-            if (rsh == null)
+            if (dtLmt == null)
                 LoadLmtData();
             try
             {
-                DataRow[] drs = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid));
+                DataRow[] drs = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid));
                 if (drs.Length > 0)
                     ret = Convert.ToString(drs[0][(string)global::g.kk.aaco()]);
             }
@@ -337,13 +337,13 @@ namespace w
         internal static Color GetLmtBackColor(int vfid, string code)
         {
             Color baseColor = Color.Transparent;
-            if (rsh == null)
+            if (dtLmt == null)
                 LoadLmtData();
             try
             {
                 // The middle fragment has to open a quoted string comparison, because only the
                 // closing quote is added after code.
-                DataRow[] drs = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + (string)global::g.kk.aacl() + code + @"'");
+                DataRow[] drs = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + (string)global::g.kk.aacl() + code + @"'");
                 if (drs.Length > 0)
                 {
                     switch (Convert.ToInt32(drs[0][(string)global::g.kk.aacn()]))
@@ -373,11 +373,11 @@ namespace w
         internal static string GetLmtBackColorCd(int vfid, string code)
         {
             string ret = "";
-            if (rsh == null)
+            if (dtLmt == null)
                 LoadLmtData();
             try
             {
-                DataRow[] drs = rsh.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + (string)global::g.kk.aacl() + code + @"'");
+                DataRow[] drs = dtLmt.Select(ac.VFMNT_VF_ID + Convert.ToString(vfid) + (string)global::g.kk.aacl() + code + @"'");
                 if (drs.Length > 0)
                     ret = Convert.ToString(drs[0][(string)global::g.kk.aacm()]);
             }
@@ -392,7 +392,7 @@ namespace w
         #region "SYSTEM SETTING"
         internal static void LoadSysSettingData()
         {
-            rsi = new DataTable();
+            dtSysSetting = new DataTable();
             try
             {
                 using (SqlConnection conn = new SqlConnection(ac.ConnectionString2))
@@ -400,7 +400,7 @@ namespace w
                     conn.Open();
                     SqlCommand comm = conn.CreateCommand();
                     comm.CommandText = ac.SP_PREFIX + ac.wt + ac.SP_SUFFIX;
-                    rsi.Load(comm.ExecuteReader());
+                    dtSysSetting.Load(comm.ExecuteReader());
                 }
             }
             catch (Exception ex)
@@ -414,11 +414,11 @@ namespace w
             // -1 means "no setting". It is returned when no row matches or the stored value is not
             // numeric.
             int ret = -1;
-            if (rsi == null)
+            if (dtSysSetting == null)
                 LoadSysSettingData();
             try
             {
-                DataRow[] drs = rsi.Select(ac.DIVED_SIDE + "=" + Convert.ToString(side) + " and " + ac.DIVED_SIDEKAKAKU + "= '" + sidekakaku + "'");
+                DataRow[] drs = dtSysSetting.Select(ac.DIVED_SIDE + "=" + Convert.ToString(side) + " and " + ac.DIVED_SIDEKAKAKU + "= '" + sidekakaku + "'");
                 if (drs.Length > 0)
                 {
                     DataRow dr = drs[0];
@@ -515,10 +515,10 @@ namespace w
         {
             try
             {
-                // Load errors are ignored here. rsj may be left empty or partly filled.
-                rsj = new DataTable();
+                // Load errors are ignored here. dtPC may be left empty or partly filled.
+                dtPC = new DataTable();
                 SqlDataAdapter adapter = new SqlDataAdapter(ac.SP_PREFIX + ac.w8 + ac.SP_SUFFIX, ac.ConnectionString2);
-                adapter.Fill(rsj);
+                adapter.Fill(dtPC);
             }
             catch (Exception)
             {
@@ -540,7 +540,7 @@ namespace w
             {
                 // The registry group is initialised only on the server PC, and only when its flag
                 // value is missing or empty. A value of null means the key does not exist yet.
-                string groupName = ac.REG_PATH + @"\" + rsk;
+                string groupName = ac.REG_PATH + @"\" + m_strHandyStartRegGroup;
 
                 Object valueVer = Registry.GetValue(groupName, (string)global::g.kk.aaau(), ""); //初期値はnull
                 if(valueVer == null || Convert.ToString(valueVer) == "")
@@ -554,7 +554,7 @@ namespace w
             if (xkf() == true)
                 ret = false;
             else
-                ret = global::w.EtcFunction.GetRegValue(rsk, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()) == (string)global::g.kk.zaf() ? true : false;
+                ret = global::w.EtcFunction.GetRegValue(m_strHandyStartRegGroup, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()) == (string)global::g.kk.zaf() ? true : false;
             return ret;
         }
         #endregion for 仓 end
@@ -614,13 +614,13 @@ namespace w
 
                     DataRow dr = dt.Rows[0];
 
-                    global::w.EtcFunction.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PAGE, Convert.ToString(dr[ac.PD_GRIDPG]));
+                    global::w.EtcFunction.SetRegValue(m_strHandyStartRegGroup, ac.REG_NAME_HANDY_START_PAGE, Convert.ToString(dr[ac.PD_GRIDPG]));
                     // The start password is copied from the cash drawer port registry value, not
                     // from the database row.
-                    global::w.EtcFunction.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PASS, global::w.EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_CASHDRAWER, ""));
+                    global::w.EtcFunction.SetRegValue(m_strHandyStartRegGroup, ac.REG_NAME_HANDY_START_PASS, global::w.EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_CASHDRAWER, ""));
                     // The flag is stored as one of two registry strings. It is the same pair that
                     // CheckEnableStartCommonkey compares against.
-                    global::w.EtcFunction.SetRegValue(rsk, (string)global::g.kk.aaau(), Convert.ToBoolean(dr[ac.PD_GRIDPG_PWD]) == false ? (string)global::g.kk.ylh() : (string)global::g.kk.zaf());
+                    global::w.EtcFunction.SetRegValue(m_strHandyStartRegGroup, (string)global::g.kk.aaau(), Convert.ToBoolean(dr[ac.PD_GRIDPG_PWD]) == false ? (string)global::g.kk.ylh() : (string)global::g.kk.zaf());
                 }
             }
             catch (Exception ex)

@@ -24,7 +24,7 @@ namespace w
 			return ә.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
-		// The CR link (ClinicSettings.xis) for every karte added at once, as FormCustInfo sends one (OutputSugodaseCR).
+		// The CR link (ClinicSettings.IsUseSugodaseCR) for every karte added at once, as FormCustInfo sends one (OutputSugodaseCR).
 		internal static void OutputSugodaseCR(List<string> karte_nos)
 		{
 			foreach (string karte_no in karte_nos)

@@ -37,7 +37,7 @@ namespace w
 			bool result = false;
 
 			//初期化処理
-			string OpPath = ClinicSettings.E((String)global::g.kk.aavb());
+			string OpPath = ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavb());
 			//レコード情報保存先ファイルパスの先頭の「"」消去
 			char[] leadingQuotes = new char[]
 			{
@@ -87,7 +87,7 @@ namespace w
                 // Settings are parsed into static fields that BuildRecordHeader and BuildRecordLine read later.
                 // If parsing throws, the warning below is shown and the method carries on with
                 // whatever fields were set before the failure or kept from an earlier call.
-                string fileSetting = ClinicSettings.E((String)global::g.kk.aavg()).Trim();
+                string fileSetting = ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavg()).Trim();
                 // The output extension comes from this setting. The record_quote_values flag is only ever set to
                 // true here and is never reset to false in this method.
                 if (fileSetting.StartsWith((String)global::g.kk.aavh()))
@@ -106,17 +106,17 @@ namespace w
 					record_file_extension = (String)global::g.kk.aanz();
 				}
                 record_with_header = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(
-                    ClinicSettings.E((String)global::g.kk.aavi()), (String)global::g.kk.zaf(), false
+                    ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavi()), (String)global::g.kk.zaf(), false
                 ) == 0;
                 // record_owner_items must hold at least 9 entries and record_pet_items at least 8, because they are indexed up
                 // to record_owner_items[8] and record_pet_items[7] here and in BuildRecordHeader. A shorter list throws
                 // IndexOutOfRangeException, which the catch below reports.
-                record_owner_items = Strings.Split(ClinicSettings.E((String)global::g.kk.aavj()), (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
-				record_pet_items = Strings.Split(ClinicSettings.E((String)global::g.kk.aavk()), (String)global::g.kk.zae(), -1, 
+                record_owner_items = Strings.Split(ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavj()), (String)global::g.kk.zae(), -1, Microsoft.VisualBasic.CompareMethod.Binary);
+				record_pet_items = Strings.Split(ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavk()), (String)global::g.kk.zae(), -1, 
                     Microsoft.VisualBasic.CompareMethod.Binary);
 				// The kana style maps to record_kana_style as 0, 1 or 2. Any value that matches no option falls
 				// back to 0, the same as the first option.
-				string kanaSetting = ClinicSettings.E((String)global::g.kk.aavl());
+				string kanaSetting = ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavl());
 				if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(kanaSetting, (String)global::g.kk.ylh(), 
                     false) == 0)
 				{
@@ -142,7 +142,7 @@ namespace w
 						}
 					}
 				}
-                record_with_claim_kind = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(ClinicSettings.E((String)global::g.kk.aavm()), (String)global::g.kk.zaf(), 
+                record_with_claim_kind = Microsoft.VisualBasic.CompilerServices.Operators.CompareString(ClinicSettings.GetRecordInfoSetting((String)global::g.kk.aavm()), (String)global::g.kk.zaf(), 
                     false) == 0;
 				// record_owner_items[0], record_owner_items[8], record_pet_items[5] and record_pet_items[6] hold a flag followed by an option, separated
 				// by xpw, and the option is read from index 1. If an entry has no xpw part, the

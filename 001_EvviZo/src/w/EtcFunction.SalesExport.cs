@@ -70,10 +70,10 @@ namespace w
             // sale header.
             if (table.Rows.Count > 0) {
                 string slipNo = Conversions.ToString(table.Rows[0][kk.abal()]);
-                // When ClinicSettings.xiy() returns 4, the second character of each detail code is removed,
+                // When ClinicSettings.GetSalesExportType() returns 4, the second character of each detail code is removed,
                 // for example "A1234" becomes "A234". Codes shorter than 2 characters throw and
                 // end the export.
-                bool removeSecondChar = ClinicSettings.xiy() == 4;
+                bool removeSecondChar = ClinicSettings.GetSalesExportType() == 4;
                 StringBuilder output = new StringBuilder();
                 try {
                     string recordKind = kk.abam(), slipValue = slipNo, headerValue1;
@@ -162,7 +162,7 @@ namespace w
                     ProjectData.ClearProjectError();
                     return false;
                 }
-                string outputDirectory = ClinicSettings.Y();
+                string outputDirectory = ClinicSettings.GetSalesExportFolder();
                 try {
                     // The output folder is created on first use. A failure here stops the export
                     // before any file is opened.
@@ -215,11 +215,11 @@ namespace w
             return true;
         }
         /// <summary>
-        /// Accepts a number only under the two lengths set by the setting from ClinicSettings.xjg(), 16 or 14.
+        /// Accepts a number only under the two lengths set by the setting from ClinicSettings.GetNumberLength(), 16 or 14.
         /// Any other setting leaves the result false for every input.
         /// </summary>
         internal static bool IsValidNumber(string number) {
-            int expectedLength = ClinicSettings.xjg();
+            int expectedLength = ClinicSettings.GetNumberLength();
             bool result = false;
             // 16-digit mode. The raw input must already be 16 characters before any cleanup. After
             // the cleanup below it must still be 16 characters and must not match the pattern.
@@ -241,7 +241,7 @@ namespace w
                 // 16-digit mode. Any other length stays false.
                 switch (number.Length - 14) {
                     case 0:
-                        string prefixList = ClinicSettings.k();
+                        string prefixList = ClinicSettings.GetNumberPrefixList();
                         // An empty prefix setting accepts every 14-character number. Otherwise the
                         // number must start with one of the listed prefixes, compared after
                         // trimming each entry. The comparison is case- and culture-sensitive, as
@@ -446,7 +446,7 @@ namespace w
         internal static string ExtractNumber(string code) {
             string result = "";
             try {
-                string prefixSetting = ClinicSettings.n();
+                string prefixSetting = ClinicSettings.GetNumberPrefix();
                 string head = code.Substring(0, 2);
                 string middle = code.Substring(6, 4);
                 string marker = code.Substring(43, 1);

@@ -390,7 +390,7 @@ namespace w
         {
             int ret_val = 0;
 
-            switch (ClinicSettings.H())
+            switch (ClinicSettings.GetVfdOutputMode())
             {
                 case 0: break; //아무 조치 없음
                 case 1: //com port에 직접 쏘기
@@ -416,7 +416,7 @@ namespace w
            
             int ret_val = -1;
 
-            string COMPort = ClinicSettings.xkp();
+            string COMPort = ClinicSettings.GetVfdComPort();
             
             if (COMPort != "")
             {
@@ -471,7 +471,7 @@ namespace w
                 VFD_COM_CLOSE();
             }
 
-            string COMPort = ClinicSettings.xkp();
+            string COMPort = ClinicSettings.GetVfdComPort();
 
             if (COMPort != "")
             {
@@ -507,10 +507,10 @@ namespace w
 
         private static void VFD_COM_CLOSE()
         {
-            // When ClinicSettings.xji() is false, or the mode is not 1, the port is left as it is.
-            if (ClinicSettings.xji() == false) return;
+            // When ClinicSettings.IsUseVfd() is false, or the mode is not 1, the port is left as it is.
+            if (ClinicSettings.IsUseVfd() == false) return;
 
-            if (ClinicSettings.H() == 1) //COM포트로 쏠 때만
+            if (ClinicSettings.GetVfdOutputMode() == 1) //COM포트로 쏠 때만
             {
                 if (vfd_port != null)
                 {

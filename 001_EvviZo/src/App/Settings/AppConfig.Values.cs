@@ -6,7 +6,7 @@ namespace App.Settings
     // detail paste.
     internal partial class AppConfig
     {
-        // The card printer type (ClinicSettings.xiw) that means the ABS1231 reader/printer (ABS-V31).
+        // The card printer type (ClinicSettings.GetRewritePrinterType) that means the ABS1231 reader/printer (ABS-V31).
         internal static readonly string py = Conversions.ToString(ResourceStrings.gtaa());
 
         // Two-letter code of the sales-detail rows the customer screen writes (first and second letter).
