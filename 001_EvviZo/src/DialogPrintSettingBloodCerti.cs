@@ -624,7 +624,7 @@ namespace EvviZo
 			cbbxAttending.Items.Clear();
 			if (isAttending)
 			{
-				cbbxAttending.Items.AddRange(ClinicSettings.w());
+				cbbxAttending.Items.AddRange(ClinicSettings.GetStaffs());
 			}
 			else
 			{

@@ -2289,7 +2289,7 @@ namespace EvviZo
 			cbbx.Items.Clear();
 			if (all_staff)
 			{
-				cbbx.Items.AddRange(global::w.ClinicSettings.w());
+				cbbx.Items.AddRange(global::w.ClinicSettings.GetStaffs());
 			}
 			else
 			{

@@ -8,39 +8,8 @@ namespace w
     // The rest of w.ClinicSettings: its tables and names, and members its callers use.
     internal static partial class ClinicSettings
     {
-        // Master and setting tables, filled by the Load methods (the pet tables are those of
-        // ClinicSettings.cs, read here under their other names).
+        // Master and setting tables, filled by the Load methods.
         internal static DataTable dtPostcardSetting;
-
-        internal static DataTable rrn
-        {
-            get { return dtPetChara; }
-            set { dtPetChara = value; }
-        }
-
-        internal static DataTable rro
-        {
-            get { return dtPetBuild; }
-            set { dtPetBuild = value; }
-        }
-
-        internal static DataTable rrp
-        {
-            get { return dtPetDietary; }
-            set { dtPetDietary = value; }
-        }
-
-        internal static DataTable rrq
-        {
-            get { return dtPetFeedlot; }
-            set { dtPetFeedlot = value; }
-        }
-
-        internal static DataTable rrr
-        {
-            get { return dtPetLikefood; }
-            set { dtPetLikefood = value; }
-        }
 
         internal static DataTable dtBloodEval;
 
@@ -93,27 +62,6 @@ namespace w
 
         // Cached settings section (see IsUseRecordInfoFile).
         internal static string m_strRecordInfoSettings;
-
-        /// <summary>
-        /// The settings text of this PC: the lines GetSetting reads from the database.
-        /// </summary>
-        internal static string xkc()
-        {
-            return GetSetting();
-        }
-
-        internal static string xkr()
-        {
-            return GetSetting();
-        }
-
-        /// <summary>
-        /// Code of a pet kind by its name (see GetPetKindCode); -1 when unknown.
-        /// </summary>
-        internal static int c(string kind_name)
-        {
-            return GetPetKindCode(kind_name);
-        }
 
         /// <summary>
         /// Loads the clinic's option settings (see ClinicSettings.ё.LoadClinicOption).

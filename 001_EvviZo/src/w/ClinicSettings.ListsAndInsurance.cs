@@ -24,7 +24,7 @@ namespace w
             List<string> ret_list = new List<string>();
 
             // 該当する動物種類に設定された性格を追加
-            int kind_id = c(kind_name);
+            int kind_id = GetPetKindCode(kind_name);
             // An unknown kind name (id -1) yields a one-item list holding an empty string, not an
             // empty list, so a bound combo box still gets a blank entry to select.
             if (kind_id == -1)
@@ -33,7 +33,7 @@ namespace w
             }
             // The filter is the column expression with the id appended directly, so the constant
             // is expected to carry its own comparison operator; results are sorted by name.
-            DataRow[] rows = rrn.Select(ac.COL_PET_KIND_ID + kind_id.ToString(), ac.COL_NAME);
+            DataRow[] rows = dtPetChara.Select(ac.COL_PET_KIND_ID + kind_id.ToString(), ac.COL_NAME);
             foreach (DataRow row in rows)
             {
                 ret_list.Add( Conversions.ToString( row[ac.COL_NAME]));
@@ -53,7 +53,7 @@ namespace w
             List<string> ret_list = new List<string>();
 
             // 該当する動物種類に設定された体格を追加
-            int kind_id = c(kind_name);
+            int kind_id = GetPetKindCode(kind_name);
             // As with the trait list, an unknown kind gives a single blank entry rather than an
             // empty list.
             if (kind_id == -1)
@@ -62,7 +62,7 @@ namespace w
             }
             // Sorted by kind descending, then by order, so entries for the higher kind value come
             // first and each group keeps its configured sequence.
-            DataRow[] rows = rro.Select(ac.COL_PET_KIND_ID + kind_id.ToString(), "kind DESC, order");
+            DataRow[] rows = dtPetBuild.Select(ac.COL_PET_KIND_ID + kind_id.ToString(), "kind DESC, order");
             foreach (DataRow row in rows)
             {
                 ret_list.Add( Conversions.ToString( row[ac.COL_NAME]));
@@ -79,7 +79,7 @@ namespace w
         public static List<string> GetDietaryList()
         {
             List<string> ret_list = new List<string>();
-            foreach (DataRow row in rrp.Rows)
+            foreach (DataRow row in dtPetDietary.Rows)
             {
                 ret_list.Add( Conversions.ToString( row[ac.COL_DIETARY]));
             }
@@ -94,7 +94,7 @@ namespace w
         public static List<string> GetFeedlotList()
         {
             List<string> ret_list = new List<string>();
-            foreach (DataRow row in rrq.Rows)
+            foreach (DataRow row in dtPetFeedlot.Rows)
             {
                 ret_list.Add( Conversions.ToString( row[ac.COL_FEEDLOT]));
             }
@@ -109,7 +109,7 @@ namespace w
         public static List<string> GetLikeFoodList()
         {
             List<string> ret_list = new List<string>();
-            foreach (DataRow row in rrr.Rows)
+            foreach (DataRow row in dtPetLikefood.Rows)
             {
                 ret_list.Add( Conversions.ToString( row[ac.COL_FOOD]));
             }

@@ -20,13 +20,6 @@ namespace w
             ClinicSettings.ё.LoadDeadLost();
         }
 
-        // The name the e-karte's print dialogs (FormPrintSettingCertificate, DialogPrintSettingBloodCerti) use for the
-        // whole staff list.
-        internal static string[] w()
-        {
-            return GetStaffs();
-        }
-
         // The name FormPrintSettingKensaGraph uses for the list its approver combo offers besides the director and the veterinarians: the whole staff.
         internal static string[] getEmbryos()
         {

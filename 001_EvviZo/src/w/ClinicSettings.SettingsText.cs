@@ -14,7 +14,7 @@ namespace w
     internal partial class ClinicSettings
     {
         /// <summary>
-        /// Looks up one key in the settings text from xkr() and returns the trimmed text after the
+        /// Looks up one key in the settings text from GetSetting() and returns the trimmed text after the
         /// first separator on the matching line. The key may appear anywhere in a line, not only at
         /// its start, so a key that is contained in another key's name can match the wrong line;
         /// the first matching line wins. Returns an empty string when the settings text is empty,
@@ -23,7 +23,7 @@ namespace w
         private static string GetSettingValue(string key)
         {
             string value = "";
-            string settings = xkr();
+            string settings = GetSetting();
             if (Operators.CompareString(settings, "", false) != 0)
             {
                 string[] lines = Strings.Split(settings, (string)global::g.kk.ypq(), -1, CompareMethod.Binary);
@@ -159,7 +159,7 @@ namespace w
         internal static int GetSalesExportType()
         {
             int value = 4;
-            string settings = xkr();
+            string settings = GetSetting();
             if (Operators.CompareString(settings, "", false) != 0)
             {
                 string[] lines = Strings.Split(settings, (string)global::g.kk.ypq(), -1, CompareMethod.Binary);

@@ -20,7 +20,7 @@ namespace w
         internal static bool CheckServerNetwork()
         {
             bool ret = false;
-            String macAdd = xkc();
+            String macAdd = GetSetting();
             if (macAdd != "")
             {
                 // The settings text holds one entry per '¶'-separated line. The result is true
@@ -75,7 +75,7 @@ namespace w
         internal static string GetSettingFolderPath()
         {
             string ret = "";
-            String settings = xkc();
+            String settings = GetSetting();
             if (settings != "")
             {
                 // Only the first line containing the folder key is used. Its value is unquoted and
