@@ -447,7 +447,7 @@ namespace EvviZo
 			}
 
 			var time = mta.aao;
-			if (!global::w.ClinicSettings.xiq())
+			if (!global::w.ClinicSettings.IsFcrIdZeroPadded())
 			{
 				int hNum, mNum;
 

@@ -136,7 +136,7 @@ namespace w
             return enabled;
         }
 
-        internal static bool xiq()
+        internal static bool IsFcrIdZeroPadded()
         {
             string text = GetSettingValue((string)global::g.kk.bzjb());
             bool enabled = false;
@@ -148,7 +148,7 @@ namespace w
             return enabled;
         }
 
-        internal static bool xjp()
+        internal static bool IsRegiusIdZeroPadded()
         {
             string text = GetSettingValue((string)global::g.kk.bzjc());
             bool enabled = false;
@@ -160,7 +160,7 @@ namespace w
             return enabled;
         }
 
-        internal static bool xjq()
+        internal static bool IsVitaCRIdZeroPadded()
         {
             string text = GetSettingValue((string)global::g.kk.bzjd());
             bool enabled = false;

@@ -125,7 +125,7 @@ namespace w
 
                     }
                 }
-                if (!ClinicSettings.xjq())
+                if (!ClinicSettings.IsVitaCRIdZeroPadded())
                 {
                     // This parses both parts of flow_id as integers and rejoins them, which drops
                     // leading zeros. For example, "007" and "01" become "7" and "1". Parts after

@@ -481,7 +481,7 @@ namespace w
 				// becomes "7"+sep+"12". An id with fewer than two parts, or with non-numeric
 				// parts, throws here. This code is outside any try block, so the exception leaves
 				// the method.
-				if (!ClinicSettings.xiq())
+				if (!ClinicSettings.IsFcrIdZeroPadded())
 				{
 					int idFirst = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[0]);
 					int idSecond = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[1]);
@@ -670,7 +670,7 @@ namespace w
 						return false;
 					}
 				}
-				if (!ClinicSettings.xjp())
+				if (!ClinicSettings.IsRegiusIdZeroPadded())
 				{
 					int idFirst = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[0]);
 					int idSecond = Conversions.ToInteger(Strings.Split(patientId, (string)kk.yif(), -1, CompareMethod.Binary)[1]);
