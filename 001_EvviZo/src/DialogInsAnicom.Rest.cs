@@ -10,11 +10,11 @@ using g;
 
 namespace EvviZo
 {
-	// The Anicom insurance dialog's controls (wee, its InitializeComponent), its handlers and the approval number
+	// The Anicom insurance dialog's controls (InitializeComponent), its handlers and the approval number
 	// inquiry.
 	public partial class DialogInsAnicom
 	{
-		private void wee()
+		private void InitializeComponent()
 		{
 			this.components = new System.ComponentModel.Container();
 			this.pnl_btns = new Panel();
@@ -1021,7 +1021,7 @@ namespace EvviZo
 		}
 
 		// 入力の確認。誤りの内容を msg に返す
-		private bool dxj(ref string msg)
+		private bool check_input(ref string msg)
 		{
 			msg = "";
 			if (!is_valid_code(lbl_code.Text))
@@ -1070,7 +1070,7 @@ namespace EvviZo
 		private void dxl(object sender, EventArgs args)
 		{
 			string msg = "";
-			if (!dxj(ref msg))
+			if (!check_input(ref msg))
 			{
 				lbl_msg_err.Text = msg;
 				return;
@@ -1239,7 +1239,7 @@ namespace EvviZo
 		}
 
 		// 接続ツールで承認番号を照会する。結果は on_application_idle が読む
-		private void w4()
+		private void request_approval_no()
 		{
 			string path = Path.GetFullPath(global::w.ac.PATH_WEB_CONNECT);
 			if (!File.Exists(path))
@@ -1260,7 +1260,7 @@ namespace EvviZo
 		}
 
 		// 照会の後、前回の結果の表示を消す (新しい結果は on_application_idle が出す)
-		private void wl()
+		private void clear_web_msg()
 		{
 			lbl_msg1.Text = "";
 			lbl_msg2.Text = "";
@@ -1268,7 +1268,7 @@ namespace EvviZo
 		}
 
 		// 照会できた: 承認番号と補償割合を受け取る
-		private void wm()
+		private void receive_approval()
 		{
 			is_web_ok = true;
 			result_str1 = global::w.EtcFunction.GetResultValue(response_text, key_03);
@@ -1292,7 +1292,7 @@ namespace EvviZo
 		}
 
 		// 照会はできたが承認されなかった: 返ってきた文を出す
-		private void weh()
+		private void receive_refusal()
 		{
 			is_web_ok = true;
 			spec_ins.web_result = false;
@@ -1303,7 +1303,7 @@ namespace EvviZo
 		}
 
 		// 接続できなかった: 手入力にする
-		private void wei()
+		private void set_manual_input()
 		{
 			spec_ins.web_result = false;
 			spec_ins.method = (string)kk.yhw();
@@ -1314,7 +1314,7 @@ namespace EvviZo
 		}
 
 		// 照会の結果を表示に移す
-		private void wY()
+		private void show_web_result()
 		{
 			pnl_web_msg.Visible = true;
 			lbl_msg1.Text = spec_ins.msg1;

@@ -1724,7 +1724,7 @@ namespace EvviZo
 			result_str9 = "";
 			// Called before the arguments are stored, so nothing it runs can see spec_ins,
 			// account_info or the date range yet.
-			wee();
+			InitializeComponent();
 			spec_ins = spec_ins_data;
 			account_info = account;
 			// The readonly range can only be set here. It is fixed for the life of the dialog,
@@ -1780,7 +1780,7 @@ namespace EvviZo
 			result_str7 = "";
 			result_str8 = (string)kk.asbe();
 			result_str9 = "";
-			wee();
+			InitializeComponent();
 			sales_row = row;
 			date_from = Conversions.ToDate(from_date);
 			date_to = Conversions.ToDate(to_date);
@@ -1909,7 +1909,7 @@ namespace EvviZo
 		private bool is_input_valid()
 		{
 			string text = "";
-			return dxj(ref text);
+			return check_input(ref text);
 		}
 		/// <summary>
 		/// Keeps the text from before editing so Leave can restore it when the new text is not a
@@ -2121,14 +2121,14 @@ namespace EvviZo
 				DialogResult dialogResult = MessageBox.Show(text2, (string)kk.awvb(), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation);
 				if (dialogResult == DialogResult.Yes)
 				{
-					w4();
-					wl();
+					request_approval_no();
+					clear_web_msg();
 				}
 			}
 			else
 			{
-				w4();
-				wl();
+				request_approval_no();
+				clear_web_msg();
 			}
 		}
 		/// <summary>
@@ -2214,19 +2214,19 @@ namespace EvviZo
 				{
 					if (Operators.CompareString(global::w.EtcFunction.GetResultValue(response_text, key_02), (string)kk.adtb(), false) == 0)
 					{
-						wm();
+						receive_approval();
 					}
 					else
 					{
-						weh();
+						receive_refusal();
 					}
 				}
 				else
 				{
 					is_web_ok = false;
-					wei();
+					set_manual_input();
 				}
-				wY();
+				show_web_result();
 				// Brings the dialog back to the front after the external process has had focus.
 				Activate();
 			}
