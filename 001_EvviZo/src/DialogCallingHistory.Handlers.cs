@@ -26,7 +26,7 @@ namespace EvviZo
 
 			internal static string GetClinicNo()
 			{
-				return global::w.ClinicSettings.ё.GetClinicNumber();
+				return global::w.ClinicSettings.Impl.GetClinicNumber();
 			}
 
 			internal static void ShowNotice(string message)

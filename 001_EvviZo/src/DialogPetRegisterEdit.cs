@@ -614,7 +614,7 @@ namespace EvviZo
 			}
 			if (!result)
 			{
-				global::w.EtcFunction.ә.BlinkLabels(labels.ToArray());
+				global::w.EtcFunction.Impl.BlinkLabels(labels.ToArray());
 			}
 			return result;
 		}

@@ -171,7 +171,7 @@ namespace EvviZo
                 w.ClinicSettings.TaxType tax = w.ClinicSettings.GetTaxType();
                 if (tax == w.ClinicSettings.TaxType.OutTax)
                 {
-                    zeiNuki = zeiKomi + new decimal(w.EtcFunction.ә.GetOutTax(zeiKomi));
+                    zeiNuki = zeiKomi + new decimal(w.EtcFunction.Impl.GetOutTax(zeiKomi));
                 }
                 else
                 {

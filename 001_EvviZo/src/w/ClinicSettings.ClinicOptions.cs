@@ -64,27 +64,27 @@ namespace w
         internal static string m_strRecordInfoSettings;
 
         /// <summary>
-        /// Loads the clinic's option settings (see ClinicSettings.ё.LoadClinicOption).
+        /// Loads the clinic's option settings (see ClinicSettings.Impl.LoadClinicOption).
         /// </summary>
         internal static void LoadClinicOptionFromDB()
         {
-            ё.LoadClinicOption();
+            Impl.LoadClinicOption();
         }
 
-        // The Regius and VitaCR output settings are records 3 and 4 of ClinicSettings.ё (same order as ClinicSettings.cs).
+        // The Regius and VitaCR output settings are records 3 and 4 of ClinicSettings.Impl (same order as ClinicSettings.cs).
         internal static string GetRegiusOutputPath()
         {
-            return ё.GetRecord3Path();
+            return Impl.GetRecord3Path();
         }
 
         internal static string GetVitaCROutputPath()
         {
-            return ё.GetRecord4Path();
+            return Impl.GetRecord4Path();
         }
 
         internal static int GetVitaCROutput()
         {
-            return ё.GetRecord4DeviceNo();
+            return Impl.GetRecord4DeviceNo();
         }
 
         // Settings read from the settings text (GetSettingValue), in the shape of xjn, GetNumberPrefix and GetNumberLength.

@@ -9,10 +9,10 @@ namespace w
 {
     internal static partial class ClinicSettings
     {
-        // ClinicSettings.ё: the bodies behind ClinicSettings' members (ClinicSettings.cs and ClinicSettings.cs call them). Tables are
+        // ClinicSettings.Impl: the bodies behind ClinicSettings' members (ClinicSettings.cs and ClinicSettings.cs call them). Tables are
         // read from the master database whole (ypv() + table, as LoadVeterinarys does); values
         // are read from the clinic row, the option row or the print settings by hidden column.
-        internal partial class ё
+        internal partial class Impl
         {
             private static string ClinicValue(string column)
             {

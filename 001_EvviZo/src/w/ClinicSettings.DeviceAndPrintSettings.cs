@@ -6,7 +6,7 @@ namespace w
     {
         #region 取得情報の格納
 
-        internal partial class ё
+        internal partial class Impl
         {
             /// <summary>
             /// Returns the video folder from the first row of the movie master, always ending in a

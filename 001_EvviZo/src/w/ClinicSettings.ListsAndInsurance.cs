@@ -122,7 +122,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadBloodEval()
         {
-            ClinicSettings.ё.LoadBloodEval();
+            ClinicSettings.Impl.LoadBloodEval();
         }
 
         /// <summary>
@@ -131,7 +131,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadBloodFinding()
         {
-            ClinicSettings.ё.LoadBloodFinding();
+            ClinicSettings.Impl.LoadBloodFinding();
         }
 
         /// <summary>
@@ -171,7 +171,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetAdultDay()
         {
-            return ClinicSettings.ё.GetAdultDay();
+            return ClinicSettings.Impl.GetAdultDay();
         }
 
 
@@ -182,7 +182,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetGeriatricAge()
         {
-            return ClinicSettings.ё.GetGeriatricAge();
+            return ClinicSettings.Impl.GetGeriatricAge();
         }
 
         /// <summary>
@@ -192,7 +192,7 @@ namespace w
         /// <remarks></remarks>
         public static int[] GetPrtSetting_BloodExam()
         {
-            return ClinicSettings.ё.GetPrtSetting_BloodExam();
+            return ClinicSettings.Impl.GetPrtSetting_BloodExam();
         }
 
         /// <summary>
@@ -212,7 +212,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_Postcode()
         {
-            return ClinicSettings.ё.GetOffset_PostCard_Postcode();
+            return ClinicSettings.Impl.GetOffset_PostCard_Postcode();
         }
 
         /// <summary>
@@ -222,7 +222,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_AddrName()
         {
-            return ClinicSettings.ё.GetOffset_PostCard_AddrName();
+            return ClinicSettings.Impl.GetOffset_PostCard_AddrName();
         }
 
         /// <summary>
@@ -232,7 +232,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowDivideLine()
         {
-            return ClinicSettings.ё.IsShowDivideLine();
+            return ClinicSettings.Impl.IsShowDivideLine();
         }
 
         /// <summary>
@@ -242,7 +242,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_Contents()
         {
-            return ClinicSettings.ё.GetOffset_PostCard_Contents();
+            return ClinicSettings.Impl.GetOffset_PostCard_Contents();
         }
 
         /// <summary>
@@ -252,7 +252,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowClinicName_PostCard()
         {
-            return ClinicSettings.ё.IsShowClinicName_PostCard();
+            return ClinicSettings.Impl.IsShowClinicName_PostCard();
         }
 
         /// <summary>
@@ -262,7 +262,7 @@ namespace w
         /// <remarks></remarks>
         public static Point GetOffset_PostCard_ClinicLogo()
         {
-            return ClinicSettings.ё.GetOffset_PostCard_ClinicLogo();
+            return ClinicSettings.Impl.GetOffset_PostCard_ClinicLogo();
         }
 
         /// <summary>
@@ -272,7 +272,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsShowPostpaid()
         {
-            return ClinicSettings.ё.IsShowPostpaid();
+            return ClinicSettings.Impl.IsShowPostpaid();
         }
 
         /// <summary>
@@ -282,7 +282,7 @@ namespace w
         /// <remarks></remarks>
         public static Image GetImgPostpaid()
         {
-            return ClinicSettings.ё.GetImgPostpaid();
+            return ClinicSettings.Impl.GetImgPostpaid();
         }
 
         /// <summary>
@@ -291,7 +291,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadInsInfo()
         {
-            ClinicSettings.ё.LoadInsInfo();
+            ClinicSettings.Impl.LoadInsInfo();
         }
 
         /// <summary>
@@ -300,7 +300,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadInsPlan()
         {
-            ClinicSettings.ё.LoadInsPlan();
+            ClinicSettings.Impl.LoadInsPlan();
         }
 
         /// <summary>
@@ -310,7 +310,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetInsInfoDataTable()
         {
-            return ClinicSettings.ё.GetInsInfoDataTable();
+            return ClinicSettings.Impl.GetInsInfoDataTable();
         }
 
         /// <summary>
@@ -320,7 +320,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetInsPlanDataTable()
         {
-            return ClinicSettings.ё.GetInsPlanDataTable();
+            return ClinicSettings.Impl.GetInsPlanDataTable();
         }
 
         /// <summary>
@@ -331,7 +331,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsClinicCodeFromPlancode(string plan_code)
         {
-            return ClinicSettings.ё.GetInsClinicCodeFromPlancode(plan_code);
+            return ClinicSettings.Impl.GetInsClinicCodeFromPlancode(plan_code);
         }
 
         /// <summary>
@@ -342,7 +342,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetInsCoverageRage(string plan_code)
         {
-            return ClinicSettings.ё.GetInsCoverageRage(plan_code);
+            return ClinicSettings.Impl.GetInsCoverageRage(plan_code);
         }
 
         /// <summary>
@@ -353,7 +353,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseInsWebApproval(string plan_code)
         {
-            return ClinicSettings.ё.IsUseInsWebApproval(plan_code);
+            return ClinicSettings.Impl.IsUseInsWebApproval(plan_code);
         }
 
         /// <summary>
@@ -364,7 +364,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseInsWebApproval(ac.InsuranceType ins_type)
         {
-            return ClinicSettings.ё.IsUseInsWebApproval(ins_type);
+            return ClinicSettings.Impl.IsUseInsWebApproval(ins_type);
         }
 
         /// <summary>
@@ -479,7 +479,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsClinicCode_Anicom()
         {
-            return ClinicSettings.ё.GetInsClinicCode_Anicom();
+            return ClinicSettings.Impl.GetInsClinicCode_Anicom();
         }
 
         /// <summary>
@@ -488,7 +488,7 @@ namespace w
         /// <returns>アイペット医療施設コード</returns>
         public static string GetInsClinicCode_IPet()
         {
-            return ClinicSettings.ё.GetInsClinicCode_IPet();
+            return ClinicSettings.Impl.GetInsClinicCode_IPet();
         }
 
         /// <summary>
@@ -497,7 +497,7 @@ namespace w
         /// <returns></returns>
         public static string GetInsClinicCode_PF()
         {
-            return ClinicSettings.ё.GetInsClinicCode_PF();
+            return ClinicSettings.Impl.GetInsClinicCode_PF();
         }
 
         /// <summary>
@@ -506,7 +506,7 @@ namespace w
         /// <returns>病院担当者情報</returns>
         public static string GetIPetAttending()
         {
-            return ClinicSettings.ё.GetIPetAttending();
+            return ClinicSettings.Impl.GetIPetAttending();
         }
 
         /// <summary>
@@ -516,7 +516,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_Anicom()
         {
-            return ClinicSettings.ё.GetEmailTo_Anicom();
+            return ClinicSettings.Impl.GetEmailTo_Anicom();
         }
 
         /// <summary>
@@ -526,7 +526,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_Anicom()
         {
-            return ClinicSettings.ё.GetEmailSubject_Anicom();
+            return ClinicSettings.Impl.GetEmailSubject_Anicom();
         }
 
         /// <summary>
@@ -536,7 +536,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_Anicom()
         {
-            return ClinicSettings.ё.GetEmailBody_Anicom();
+            return ClinicSettings.Impl.GetEmailBody_Anicom();
         }
 
         /// <summary>
@@ -576,7 +576,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_Anicom()
         {
-            return ClinicSettings.ё.GetEmailCC_Anicom();
+            return ClinicSettings.Impl.GetEmailCC_Anicom();
         }
 
         /// <summary>
@@ -586,7 +586,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_Anicom()
         {
-            return ClinicSettings.ё.GetEmailBCC_Anicom();
+            return ClinicSettings.Impl.GetEmailBCC_Anicom();
         }
 
         /// <summary>
@@ -596,7 +596,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_IPet()
         {
-            return ClinicSettings.ё.GetEmailTo_IPet();
+            return ClinicSettings.Impl.GetEmailTo_IPet();
         }
 
         /// <summary>
@@ -606,7 +606,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_IPet()
         {
-            return ClinicSettings.ё.GetEmailSubject_IPet();
+            return ClinicSettings.Impl.GetEmailSubject_IPet();
         }
 
         /// <summary>
@@ -616,7 +616,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_IPet()
         {
-            return ClinicSettings.ё.GetEmailBody_IPet();
+            return ClinicSettings.Impl.GetEmailBody_IPet();
         }
 
         /// <summary>
@@ -626,7 +626,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_IPet()
         {
-            return ClinicSettings.ё.GetEmailCC_IPet();
+            return ClinicSettings.Impl.GetEmailCC_IPet();
         }
 
         /// <summary>
@@ -636,7 +636,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_IPet()
         {
-            return ClinicSettings.ё.GetEmailBCC_IPet();
+            return ClinicSettings.Impl.GetEmailBCC_IPet();
         }
 
         /// <summary>
@@ -646,7 +646,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailTo_PF()
         {
-            return ClinicSettings.ё.GetEmailTo_PF();
+            return ClinicSettings.Impl.GetEmailTo_PF();
         }
 
         /// <summary>
@@ -656,7 +656,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailSubject_PF()
         {
-            return ClinicSettings.ё.GetEmailSubject_PF();
+            return ClinicSettings.Impl.GetEmailSubject_PF();
         }
 
         /// <summary>
@@ -666,7 +666,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBody_PF()
         {
-            return ClinicSettings.ё.GetEmailBody_PF();
+            return ClinicSettings.Impl.GetEmailBody_PF();
         }
 
         /// <summary>
@@ -704,7 +704,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailCC_PF()
         {
-            return ClinicSettings.ё.GetEmailCC_PF();
+            return ClinicSettings.Impl.GetEmailCC_PF();
         }
 
         /// <summary>
@@ -714,7 +714,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetEmailBCC_PF()
         {
-            return ClinicSettings.ё.GetEmailBCC_PF();
+            return ClinicSettings.Impl.GetEmailBCC_PF();
         }
 
         /// <summary>
@@ -727,7 +727,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetInsPaymentMaxByDay(string plan_code, int outpatient_count, int inpatient_count, int op_count)
         {
-            return ClinicSettings.ё.GetInsPaymentMaxByDay(plan_code, outpatient_count, inpatient_count, op_count);
+            return ClinicSettings.Impl.GetInsPaymentMaxByDay(plan_code, outpatient_count, inpatient_count, op_count);
         }
 
         /// <summary>
@@ -737,7 +737,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsOnlineClameUrlPre(ac.InsuranceType ins_type)
         {
-            return ClinicSettings.ё.GetInsOnlineClameUrlPre(ins_type);
+            return ClinicSettings.Impl.GetInsOnlineClameUrlPre(ins_type);
         }
 
         /// <summary>
@@ -748,7 +748,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsIdFromPlanCode(string plan_code)
         {
-            return ClinicSettings.ё.GetInsIdFromPlanCode(plan_code);
+            return ClinicSettings.Impl.GetInsIdFromPlanCode(plan_code);
         }
 
         /// <summary>
@@ -759,7 +759,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetInsRyokinNoFromPlanCode(string plan_code)
         {
-            return ClinicSettings.ё.GetInsRyokinNoFromPlanCode(plan_code);
+            return ClinicSettings.Impl.GetInsRyokinNoFromPlanCode(plan_code);
         }
 
         /// <summary>
@@ -905,7 +905,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetMoviePath()
         {
-            return ClinicSettings.ё.GetMoviePath();
+            return ClinicSettings.Impl.GetMoviePath();
         }
 
         /// <summary>
@@ -915,7 +915,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadNdFromDB()
         {
-            ClinicSettings.ё.LoadNdTable();
+            ClinicSettings.Impl.LoadNdTable();
         }
 
         /// <summary>
@@ -1245,7 +1245,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadReserveLabel()
         {
-            ClinicSettings.ё.LoadReserveLabelTable();
+            ClinicSettings.Impl.LoadReserveLabelTable();
         }
 
         /// <summary>
@@ -1255,7 +1255,7 @@ namespace w
         /// <remarks></remarks>
         public static DataTable GetRsvLblDataTable()
         {
-            return ClinicSettings.ё.GetReserveLabelTable();
+            return ClinicSettings.Impl.GetReserveLabelTable();
         }
 
         /// <summary>
@@ -1266,7 +1266,7 @@ namespace w
         /// <remarks></remarks>
         public static Color GetLabelColor(int id)
         {
-            return ClinicSettings.ё.GetReserveLabelColor(id);
+            return ClinicSettings.Impl.GetReserveLabelColor(id);
         }
 
         /// <summary>
@@ -1369,7 +1369,7 @@ namespace w
         /// <remarks></remarks>
         public static void LoadSysCoordSetting()
         {
-            ClinicSettings.ё.LoadSysCoordinate();
+            ClinicSettings.Impl.LoadSysCoordinate();
         }
 
         /// <summary>
@@ -1379,7 +1379,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseFcr()
         {
-            return ClinicSettings.ё.GetRecord1Enabled();
+            return ClinicSettings.Impl.GetRecord1Enabled();
         }
 
         /// <summary>
@@ -1389,7 +1389,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetFcrOutput()
         {
-            return ClinicSettings.ё.GetRecord1DeviceNo();
+            return ClinicSettings.Impl.GetRecord1DeviceNo();
         }
 
         /// <summary>
@@ -1399,7 +1399,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetFcrOutputPath()
         {
-            return ClinicSettings.ё.GetRecord1Path();
+            return ClinicSettings.Impl.GetRecord1Path();
         }
 
         /// <summary>
@@ -1409,7 +1409,7 @@ namespace w
         /// <remarks></remarks>
         public static int _GetFcrEKarteOutput()
         {
-            return ClinicSettings.ё.GetRecord2DeviceNo();
+            return ClinicSettings.Impl.GetRecord2DeviceNo();
         }
 
         /// <summary>
@@ -1419,7 +1419,7 @@ namespace w
         /// <remarks></remarks>
         public static string GetFcrEKarteOutputPath()
         {
-            return ClinicSettings.ё.GetRecord2Path();
+            return ClinicSettings.Impl.GetRecord2Path();
         }
 
         /// <summary>
@@ -1453,7 +1453,7 @@ namespace w
         /// <remarks></remarks>
         public static bool IsUseRegius()
         {
-            return ClinicSettings.ё.GetRecord3Enabled();
+            return ClinicSettings.Impl.GetRecord3Enabled();
         }
 
         /// <summary>
@@ -1463,7 +1463,7 @@ namespace w
         /// <remarks></remarks>
         public static int GetRegiusOutput()
         {
-            return ClinicSettings.ё.GetRecord3DeviceNo();
+            return ClinicSettings.Impl.GetRecord3DeviceNo();
         }
     }
 }

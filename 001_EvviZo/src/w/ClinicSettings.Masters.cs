@@ -12,12 +12,12 @@ namespace w
     {
         internal static void LoadReserveOptionFromDB()
         {
-            ClinicSettings.ё.LoadClinicOption();
+            ClinicSettings.Impl.LoadClinicOption();
         }
 
         internal static void LoadDeadLost()
         {
-            ClinicSettings.ё.LoadDeadLost();
+            ClinicSettings.Impl.LoadDeadLost();
         }
 
         // The name FormPrintSettingKensaGraph uses for the list its approver combo offers besides the director and the veterinarians: the whole staff.
@@ -84,7 +84,7 @@ namespace w
         }
 
         // The clinic option row the option getters read.
-        internal partial class ё
+        internal partial class Impl
         {
             internal static DataTable GetOptionTable()
             {

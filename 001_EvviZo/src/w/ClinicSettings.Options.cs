@@ -147,7 +147,7 @@ namespace w
         private static bool ClinicOptionFlag(string column)
         {
             LoadClinicOptionFromDB();
-            DataTable table = ClinicSettings.ё.GetOptionTable();
+            DataTable table = ClinicSettings.Impl.GetOptionTable();
             if (table == null || table.Rows.Count == 0 || !table.Columns.Contains(column))
             {
                 return false;

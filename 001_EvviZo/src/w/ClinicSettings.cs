@@ -179,15 +179,15 @@ namespace w
 
         // クリニック情報テーブルの読み込み
         public static void LoadClinicDataFromDB() {
-            ё.LoadClinicDataFromDB();
+            Impl.LoadClinicDataFromDB();
         }
         // 獣医師情報の取得　（氏名　＋　職名）
         public static string GetDirector() {
-            return ё.GetDirector();
+            return Impl.GetDirector();
         }
         // 獣医師情報の取得　（獣医師名　＋　イニシャル）
         public static string _GetDirectorAndInitiral() {
-            return ё._GetDirectorAndInitiral();
+            return Impl._GetDirectorAndInitiral();
         }
         // クリニック名１
         internal static string GetClinicName1() {
@@ -214,36 +214,36 @@ namespace w
 
         // クリニック名２（代表者）
         public static string GetClinicName() {
-            return ё.GetClinicName();
+            return Impl.GetClinicName();
         }
         // 郵便番号
         public static string GetClinicPostCode() {
-            return ё.GetClinicPostCode();
+            return Impl.GetClinicPostCode();
         }
         // 住所
         public static string GetClinicAddress(bool is_specsheet_addr = false) {
-            return ё.GetClinicAddress(is_specsheet_addr);
+            return Impl.GetClinicAddress(is_specsheet_addr);
         }
 
         // 電話番号
         public static string GetClinicTel() {
-            return ё.GetClinicTel();
+            return Impl.GetClinicTel();
         }
         // ロゴ
         public static System.Drawing.Image GetClinicLogo() {
-            return ё.GetClinicLogo();
+            return Impl.GetClinicLogo();
         }
         // 振込銀行情報の取得
         public static string GetBankName() {
-            return ё.GetBankName();
+            return Impl.GetBankName();
         }
         // 振込口座番号
         public static string GetBankAccountNo() {
-            return ё.GetBankAccountNo();
+            return Impl.GetBankAccountNo();
         }
         // 振込口座名義
         public static string GetBankAccountName() {
-            return ё.GetBankAccountName();
+            return Impl.GetBankAccountName();
         }
 
 
@@ -263,7 +263,7 @@ namespace w
         }
         // 実行医師情報の取得
         public static string[] GetVeterinarys() {
-            return ё.GetVeterinarys();
+            return Impl.GetVeterinarys();
         }
 
         // 獣医師情報の取得  （氏名　＋　職名）
@@ -284,7 +284,7 @@ namespace w
 
         // 獣医師情報の取得　（獣医師名　＋　イニシャル）
         public static string[] GetNickNameAndVetNames() {
-            return ё.GetNickNameAndVetNames();
+            return Impl.GetNickNameAndVetNames();
         }
 
         // 職員マスタの読み込み
@@ -298,7 +298,7 @@ namespace w
 
         // 職員情報の取得
         public static string[] GetStaffs() {
-            return ё.GetStaffs();
+            return Impl.GetStaffs();
         }
 
         // 分け記号使用の有無
@@ -409,7 +409,7 @@ namespace w
 
         // 顧客No桁数の取得
         public static int GetCustNoDigit() {
-            return ё.GetCustNoDigit();
+            return Impl.GetCustNoDigit();
         }
 
         // 重複登録制限の取得
@@ -598,39 +598,39 @@ namespace w
         }
 
         public static string[] GetHealthCenterNames() {
-            return ё.GetHealthCenterNames();
+            return Impl.GetHealthCenterNames();
         }
 
         public static PointF GetPrtPos_Pvnt() {
-            return ё.GetPrtPos_Pvnt();
+            return Impl.GetPrtPos_Pvnt();
         }
 
         public static int[] GetPrtSetting_Vac() {
-            return ё.GetPrtSetting_Vac();
+            return Impl.GetPrtSetting_Vac();
         }
 
         public static int[] GetPrtStyle_Filaria() {
-            return ё.GetPrtStyle_Filaria();
+            return Impl.GetPrtStyle_Filaria();
         }
 
         public static int[] GetPrtSetting_Kyoken() {
-            return ё.GetPrtSetting_Kyoken();
+            return Impl.GetPrtSetting_Kyoken();
         }
 
         public static int[] GetPrtSetting_FilaKensa() {
-            return ё.GetPrtSetting_FilaKensa();
+            return Impl.GetPrtSetting_FilaKensa();
         }
 
         public static string GetPriventMonth() {
-            return ё.GetPriventMonth();
+            return Impl.GetPriventMonth();
         }
 
         public static string GetCommentFilaKensa() {
-            return ё.GetCommentFilaKensa();
+            return Impl.GetCommentFilaKensa();
         }
 
         public static int[] GetPrtSetting_NekoKensa() {
-            return ё.GetPrtSetting_NekoKensa();
+            return Impl.GetPrtSetting_NekoKensa();
         }
 
         internal static List<string> GetLabelList() {
@@ -654,37 +654,37 @@ namespace w
 
         // 特定動物経過アカウント設定テーブルの読み込み
         public static void LoadSpecAccntSettingFromDB() {
-            ё.LoadSpecAccntSettingFromDB();
+            Impl.LoadSpecAccntSettingFromDB();
         }
 
         // クレジット使用テーブルの読み込み
         public static void LoadCreditCardFromDB() {
-            ё.LoadCreditCardFromDB();
+            Impl.LoadCreditCardFromDB();
         }
 
         // 特定動物経過備考テーブルの読み込み
         public static void LoadSpecCoFromDB() {
-            ё.LoadSpecCoFromDB();
+            Impl.LoadSpecCoFromDB();
         }
 
         // 特定動物経過但し書きテーブルの読み込み
         public static void LoadProvisoFromDB() {
-            ё.LoadProvisoFromDB();
+            Impl.LoadProvisoFromDB();
         }
 
         // クレジット使用するか
         public static bool IsUseCreditCard() {
-            return ё.IsUseCreditCard();
+            return Impl.IsUseCreditCard();
         }
 
         // クレジット使用リストの取得
         public static string[] GetCreditCardList() {
-            return ё.GetCreditCardList();
+            return Impl.GetCreditCardList();
         }
 
         // 特定動物経過のアカウント取得方式
         public static bool IsUse_ByAtteingSpecDetail() {
-            return ё.IsUse_ByAtteingSpecDetail();
+            return Impl.IsUse_ByAtteingSpecDetail();
         }
 
         // 特定動物経過のアカウント表示設定
@@ -701,7 +701,7 @@ namespace w
 
         // 特定動物経過のレポート　備考の項目を取得する
         public static string[] GetSpecSheetComments() {
-            return ё.GetSpecSheetComments();
+            return Impl.GetSpecSheetComments();
         }
         // 特定動物経過のレポート　備考を取得する
         internal static string GetSpecSheetComment(int x) {
@@ -720,36 +720,36 @@ namespace w
         }
 
         public static string[] GetProvisos() {
-            return ё.GetProvisos();
+            return Impl.GetProvisos();
         }
 
         public static int GetSpecSheetFormat() {
-            return ё.GetSpecSheetFormat();
+            return Impl.GetSpecSheetFormat();
         }
 
         public static string GetSpecSheetTitle() {
-            return ё.GetSpecSheetTitle();
+            return Impl.GetSpecSheetTitle();
         }
 
         public static bool IsCarryOver() {
-            return ё.IsCarryOver();
+            return Impl.IsCarryOver();
         }
 
         public static string GetDepositTitle() {
-            return ё.GetDepositTitle();
+            return Impl.GetDepositTitle();
         }
 
         public static string GetUnpaidTitle() {
-            return ё.GetUnpaidTitle();
+            return Impl.GetUnpaidTitle();
         }
 
 
         public static PointF GetPrintAjust_SpecAndReceiptA4() {
-            return ё.GetPrintAjust_SpecAndReceiptA4();
+            return Impl.GetPrintAjust_SpecAndReceiptA4();
         }
 
         public static PointF GetPrintAjust_SpecAndReceiptB5B6() {
-            return ё.GetPrintAjust_SpecAndReceiptB5B6();
+            return Impl.GetPrintAjust_SpecAndReceiptB5B6();
         }
 
         // 療院分類マスタの読み込み
@@ -858,67 +858,67 @@ namespace w
         }
 
         public static TaxType GetTaxType() {
-            return ё.GetTaxType();
+            return Impl.GetTaxType();
         }
 
         public static RoundTypeByInTax GetRoundTypeByInTax() {
-            return ё.GetRoundTypeByInTax();
+            return Impl.GetRoundTypeByInTax();
         }
 
         public static RoundTypeByOutTax GetRoundTypeByOutTax() {
-            return ё.GetRoundTypeByOutTax();
+            return Impl.GetRoundTypeByOutTax();
         }
 
         public static int GetDispTypeTotalPrice() {
-            return ё.GetDispTypeTotalPrice();
+            return Impl.GetDispTypeTotalPrice();
         }
 
         public static decimal GetTaxRate() {
-            return ё.GetTaxRate();
+            return Impl.GetTaxRate();
         }
 
         public static ac.PasswordCheckMode GetPasswordCheckMode(string fldname) {
-            return ё.GetPasswordCheckMode(fldname);
+            return Impl.GetPasswordCheckMode(fldname);
         }
 
         // 動物種類マスタの読み込み
         public static void LoadPetKind() {
-            ё.LoadPetKind();
+            Impl.LoadPetKind();
         }
 
         // 動物品種マスタの読み込み
         public static void LoadPetBreed() {
-            ё.LoadPetBreed();
+            Impl.LoadPetBreed();
         }
 
         // 動物毛色マスタの読み込み
         public static void LoadPetHairColor() {
-            ё.LoadPetHairColor();
+            Impl.LoadPetHairColor();
         }
 
         // 動物性格マスタの読み込み
         public static void LoadPetCharacter() {
-            ё.LoadPetCharacter();
+            Impl.LoadPetCharacter();
         }
 
         // 動物体格マスタの読み込み
         public static void LoadPetBuild() {
-            ё.LoadPetBuild();
+            Impl.LoadPetBuild();
         }
 
         // 動物食性マスタの読み込み
         public static void LoadPetDietary() {
-            ё.LoadPetDietary();
+            Impl.LoadPetDietary();
         }
 
         // 動物飼育区分マスタの読み込み
         public static void LoadPetFeedlot() {
-            ё.LoadPetFeedlot();
+            Impl.LoadPetFeedlot();
         }
 
         // 動物好物マスタの読み込み
         public static void LoadPetLikefood() {
-            ё.LoadPetLikefood();
+            Impl.LoadPetLikefood();
         }
 
         // ペット種類（犬・猫など）のマスタ値

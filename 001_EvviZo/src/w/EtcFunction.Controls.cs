@@ -58,10 +58,10 @@ namespace w
 			box.SelectionLength = 0;
 		}
 
-		// The label-width shortening of ә.GetAjustLengthString.
+		// The label-width shortening of Impl.GetAjustLengthString.
 		internal static string GetAjustLengthString(string text, System.Windows.Forms.Label label)
 		{
-			return ә.GetAjustLengthString(text, label);
+			return Impl.GetAjustLengthString(text, label);
 		}
 
 		// One 100 ms step of Sleep: the window handles its messages meanwhile.

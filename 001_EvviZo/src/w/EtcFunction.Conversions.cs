@@ -31,7 +31,7 @@ namespace w
 
 		// The bodies behind the wrappers of EtcFunction.cs (which calls them as Impl). Those that
 		// e holds under other names (same order and types) are joined to them here.
-		internal partial class ә
+		internal partial class Impl
 		{
 			internal static void ShowCalender(TextBox tbx, Form parent)
 			{

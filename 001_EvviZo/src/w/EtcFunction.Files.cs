@@ -12,16 +12,16 @@ namespace w
 	// as CSV or workbook, the print trace, and other programs started.
 	static partial class EtcFunction
 	{
-		// FCR and Regius links: the customer and pet go out in the files ә.WriteFcrFile and
-		// ә.WriteRegiusFile write (patient = karte no, family name = owner, first name = pet).
+		// FCR and Regius links: the customer and pet go out in the files Impl.WriteFcrFile and
+		// Impl.WriteRegiusFile write (patient = karte no, family name = owner, first name = pet).
 		internal static bool OutputFcr(string karte_no, string cust_name, string cust_name_ruby, string pet_name, string pet_name_ruby, string birthday, string sex)
 		{
-			return ә.WriteFcrFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
+			return Impl.WriteFcrFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
 		internal static bool OutputRegius(string karte_no, string cust_name, string cust_name_ruby, string pet_name, string pet_name_ruby, string birthday, string sex)
 		{
-			return ә.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
+			return Impl.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
 		// The CR link (ClinicSettings.IsUseSugodaseCR) for every karte added at once, as FormCustInfo sends one (OutputSugodaseCR).

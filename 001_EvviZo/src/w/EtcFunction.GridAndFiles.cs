@@ -19,7 +19,7 @@ namespace w
 {
 	internal partial class EtcFunction
 	{
-		internal partial class ә
+		internal partial class Impl
 		{
 			/// <summary>
 			/// Applies the shared clinic grid look. The grid is passed by ref, but only its

@@ -186,7 +186,7 @@ namespace w
             public string UserName;
         }
 
-        internal partial class ә
+        internal partial class Impl
         {
             /// <summary>
             /// ビジネスルールなしモード用関数(常にTrueを返す)

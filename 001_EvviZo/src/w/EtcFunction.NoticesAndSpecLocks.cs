@@ -15,7 +15,7 @@ namespace w
 {
     internal partial class EtcFunction
     {
-        internal partial class ә
+        internal partial class Impl
         {
             internal static void ShowCenteredNotice(string message, Form owner)
             {

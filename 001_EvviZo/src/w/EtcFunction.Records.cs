@@ -79,25 +79,25 @@ namespace w
 		// A spec can be edited here when no other PC holds its lock.
 		internal static bool LockSpec(int spec_id)
 		{
-			return !ә.IsSpecLockedByOthers(spec_id, global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname);
+			return !Impl.IsSpecLockedByOthers(spec_id, global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname);
 		}
 
 		// Tells who holds the lock of the spec (and lets it be released).
 		internal static void ShowLockingMsg(int spec_id)
 		{
-			ә.CheckSpecLock(spec_id);
+			Impl.CheckSpecLock(spec_id);
 		}
 
 		// Another PC holds the lock of the spec.
 		internal static bool IsLocking_AnotherUser(int spec_id, string address)
 		{
-			return ә.IsSpecLockedByOthers(spec_id, address);
+			return Impl.IsSpecLockedByOthers(spec_id, address);
 		}
 
 		// Releases this PC's lock of the spec.
 		internal static void UnLockSpec(int spec_id)
 		{
-			ә.DeleteOwnSpecLock(spec_id);
+			Impl.DeleteOwnSpecLock(spec_id);
 		}
 	}
 }

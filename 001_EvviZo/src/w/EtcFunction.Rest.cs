@@ -71,22 +71,22 @@ namespace w
 
 		internal static string GetRegValue(string key, string name, string defaultValue)
 		{
-			return ә.ReadRegistrySubKeyValue(key, name, defaultValue);
+			return Impl.ReadRegistrySubKeyValue(key, name, defaultValue);
 		}
 
 		internal static void SetRegValue(string key, string name, string value)
 		{
-			ә.WriteRegistrySubKeyValue(key, name, value);
+			Impl.WriteRegistrySubKeyValue(key, name, value);
 		}
 
 		internal static string GetRegValue_System(string name, string defaultValue)
 		{
-			return ә.ReadRegistryValue(name, defaultValue);
+			return Impl.ReadRegistryValue(name, defaultValue);
 		}
 
 		internal static void SetRegValue_System(string name, string value)
 		{
-			ә.WriteRegistryValue(name, value);
+			Impl.WriteRegistryValue(name, value);
 		}
 
 		/// <summary>
@@ -152,7 +152,7 @@ namespace w
 		/// </summary>
 		internal static string GetIpAddress()
 		{
-			return ә.GetLocalIPv4Address();
+			return Impl.GetLocalIPv4Address();
 		}
 
 		/// <summary>
@@ -233,17 +233,17 @@ namespace w
 
 		internal static void BlinkLabel(Label label)
 		{
-			ә.BlinkLabel(label);
+			Impl.BlinkLabel(label);
 		}
 
 		internal static void ShowNotice(string message, Form owner)
 		{
-			ә.ShowCenteredNotice(message, owner);
+			Impl.ShowCenteredNotice(message, owner);
 		}
 
 		internal static void EraseNotice()
 		{
-			ә.CloseNotice();
+			Impl.CloseNotice();
 		}
 
 		// Settings of the record export (set by CreateRecordInfoFile(petId, hokenMode)): quote the fields, and the file layout.
@@ -448,12 +448,12 @@ namespace w
 
 		internal static int GetClinicNo()
 		{
-			return Conversions.ToInteger(ClinicSettings.ё.GetClinicNumber());
+			return Conversions.ToInteger(ClinicSettings.Impl.GetClinicNumber());
 		}
 
 		internal static decimal GetRoundValueByOutTax(decimal amount)
 		{
-			return ә.RoundByOutTaxType(amount);
+			return Impl.RoundByOutTaxType(amount);
 		}
 
 		/// <summary>

@@ -18,7 +18,6 @@ using System.Threading;
 using System.Drawing;
 using System.Drawing.Imaging;
 using EvviZo.My;
-using Impl = w.EtcFunction.ә;
 
 namespace w
 {
