@@ -383,7 +383,7 @@ namespace EvviZo
 				fields[(string)global::g.kk.almy()].Visible = true;
 				fields[(string)global::g.kk.almy()].ForeColor = Color.Black;
 				// The total is the amount minus the discount, for example 10000 - 500 = 9500. The
-				// discount itself is printed with the prefix and the colour from xja.
+				// discount itself is printed with the prefix and the colour from GetHighlightColor.
 				decimal total = nsb - nsc;
 				fields[(string)global::g.kk.almy()].Value = total.ToString((string)global::g.kk.yie());
 
