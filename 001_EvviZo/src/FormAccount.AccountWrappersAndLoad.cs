@@ -1212,11 +1212,11 @@ namespace EvviZo
 
         private void ReturnToHome(object sender, EventArgs e)
         {
-            // w.EtcFunction.b() always runs. w.EtcFunction.d() follows only when w.EtcFunction.xhn() reports true.
-            global::w.EtcFunction.b();
-            if (global::w.EtcFunction.xhn())
+            // w.EtcFunction.BeforeModeChange() always runs. w.EtcFunction.CloseSubDisplays() follows only when w.EtcFunction.IsSubDisplayConnected() reports true.
+            global::w.EtcFunction.BeforeModeChange();
+            if (global::w.EtcFunction.IsSubDisplayConnected())
             {
-                global::w.EtcFunction.d();
+                global::w.EtcFunction.CloseSubDisplays();
             }
 
             // kup is cleared before the form hides, so it does not carry over into the home
@@ -1246,7 +1246,7 @@ namespace EvviZo
             }
 
             // This step runs only after the check above has passed, or when kum is not 1.
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SPECLIST;
             RaiseFormHiding(sender, e);
         }

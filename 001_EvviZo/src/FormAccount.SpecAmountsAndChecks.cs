@@ -7,7 +7,7 @@ namespace EvviZo
 	{
 		private void SetupReportTotalFields(ref C1.C1Report.C1Report report)
 		{
-			System.Drawing.Color highlightColor = global::w.ClinicSettings.xja();
+			System.Drawing.Color highlightColor = global::w.ClinicSettings.GetHighlightColor();
 			C1.C1Report.FieldCollection fields = report.Fields;
 			fields[(string)global::g.kk.almn()].Visible = true;
 			fields[(string)global::g.kk.almo()].Visible = true;
@@ -52,7 +52,7 @@ namespace EvviZo
 		}
 		private void SetupReportReceiptFields(ref C1.C1Report.C1Report report)
 		{
-			System.Drawing.Color highlightColor = global::w.ClinicSettings.xja();
+			System.Drawing.Color highlightColor = global::w.ClinicSettings.GetHighlightColor();
 			C1.C1Report.FieldCollection fields = report.Fields;
 			fields[(string)global::g.kk.almn()].Visible = false;
 			fields[(string)global::g.kk.almo()].Visible = false;
@@ -550,7 +550,7 @@ namespace EvviZo
 		{
 			System.Windows.Forms.TextBox dateBox = (System.Windows.Forms.TextBox) sender;
 			string errorMessage = "";
-			if(global::w.EtcFunction.a(dateBox.Text, ref errorMessage))
+			if(global::w.EtcFunction.CheckDate(dateBox.Text, ref errorMessage))
 			{
 				System.Windows.Forms.TextBox target = dateBox;
 				System.DateTime date = Conversions.ToDate(dateBox.Text);

@@ -256,7 +256,7 @@ namespace EvviZo
 			System.Drawing.Point location = dropDown.Location;
 			IsNewToday = dropDown.is_new_today;
 			IsNewSetDay = dropDown.is_new_setday;
-			w.EtcFunction.x(dropDown);
+			w.EtcFunction.ReleaseDialog(dropDown);
 
 			//今日を選択した。
 			if (IsNewToday)
@@ -369,7 +369,7 @@ namespace EvviZo
 			IsNewToday = dropDown.jxl;
 			IsNewSetDay = dropDown.jxm;
 			bool isListSelected = dropDown.jxn;
-			w.EtcFunction.x(dropDown);
+			w.EtcFunction.ReleaseDialog(dropDown);
 
 			//今日を選択した。
 			if (IsNewToday)

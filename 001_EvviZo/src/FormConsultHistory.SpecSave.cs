@@ -112,7 +112,7 @@ namespace EvviZo
                         {
                             if (global::w.ClinicSettings.xks())
                             {
-                                beforeText = global::w.EtcFunction.xid(specId);
+                                beforeText = global::w.EtcFunction.GetSpecSummaryText(specId);
                             }
                             if (!global::w.EtcFunction.LockSpec(specId))
                             {
@@ -196,7 +196,7 @@ namespace EvviZo
                     {
                         int recordId = CurrentKarte.w;
                         string recordKey = CurrentKarte.aao;
-                        afterText = global::w.EtcFunction.xid(specId);
+                        afterText = global::w.EtcFunction.GetSpecSummaryText(specId);
                         global::w.EtcFunction.a(recordId, recordKey, specId, (string)g.aode(), (string)g.aodf(), (string)g.yvs(), beforeText, afterText, 0m);
                     }
                     catch (Exception ex2)
@@ -276,8 +276,8 @@ namespace EvviZo
             stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.c) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.Q) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.O) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.y(CurrentKarte.O)) + g.ydw());
-            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.rsy(CurrentKarte.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.GetInsCorpName(CurrentKarte.O)) + g.ydw());
+            stringBuilder.Append(g.zfi() + SqlQuote(global::w.ClinicSettings.GetInsPlanName(CurrentKarte.O)) + g.ydw());
             stringBuilder.Append(g.zfi() + SqlQuote(CurrentKarte.L) + g.ydw());
             stringBuilder.Append((string)g.zhs() + g.zhp() + g.zhq() + g.zhq() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq());
             stringBuilder.Append((string)g.zhp() + g.zhp() + g.zhp() + g.zhq() + g.zhq() + g.zhq() + g.zhq() + g.aocs() + g.zhp() + g.zhp());

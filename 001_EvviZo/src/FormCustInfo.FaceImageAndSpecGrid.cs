@@ -204,7 +204,7 @@ namespace EvviZo
 		private void nub(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RECEPTION;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -212,7 +212,7 @@ namespace EvviZo
 		private void nuc(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -220,7 +220,7 @@ namespace EvviZo
 		private void nud(object sender, EventArgs e)
 		{
 			this.wxz();
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 			this.zR(RuntimeHelpers.GetObjectValue(sender), e);
 		}
@@ -251,7 +251,7 @@ namespace EvviZo
             switch (nqu.aas)
             {
                 case 0:
-                    if (!global::w.ClinicSettings.xje() && !this.s(null))
+                    if (!global::w.ClinicSettings.IsUseEparkReception() && !this.s(null))
                     {
                         return;
                     }
@@ -458,7 +458,7 @@ namespace EvviZo
 					string specSummary = "";
 					if (global::w.ClinicSettings.xks())
 					{
-						specSummary = global::w.EtcFunction.xid(specId);
+						specSummary = global::w.EtcFunction.GetSpecSummaryText(specId);
 					}
 					try
 					{

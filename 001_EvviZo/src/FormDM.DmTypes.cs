@@ -185,7 +185,7 @@ namespace EvviZo
         }
         private void zV(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
             zR(RuntimeHelpers.GetObjectValue(sender), e);
         }
@@ -652,7 +652,7 @@ namespace EvviZo
         }
         private void a(TextBox txtFrom, TextBox txtTo)
         {
-            string TextBoxDate1 = EtcFunction.x(txtFrom.Text);
+            string TextBoxDate1 = EtcFunction.ToFullDate(txtFrom.Text);
             if (Operators.CompareString(TextBoxDate1, "", false) != 0)
             {
                 TextBox obj2 = txtTo;

@@ -103,7 +103,7 @@ namespace EvviZo
 
 		private void btn_home_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_HOME;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -111,7 +111,7 @@ namespace EvviZo
 
 		private void btn_search_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_SEARCH;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -119,7 +119,7 @@ namespace EvviZo
 
 		private void btn_custinfo_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CUSTINFO;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -127,7 +127,7 @@ namespace EvviZo
 
 		private void btn_reserve_lefttab_Click(object sender, System.EventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_RESERVE;
 
 			FormHidingEventRaise(RuntimeHelpers.GetObjectValue(sender), e);
@@ -164,7 +164,7 @@ namespace EvviZo
 		//**受付管理一覧再取得
 		public void DispVisitorList()
 		{
-			if (!global::w.ClinicSettings.xje()) {
+			if (!global::w.ClinicSettings.IsUseEparkReception()) {
 				LoadVisitorList(DateAndTime.Today);
 			} else {
 				LoadVisitorListEpark(DateAndTime.Today);
@@ -570,7 +570,7 @@ namespace EvviZo
 			}
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.SelectKarte(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
-			global::w.EtcFunction.xht(karte_no);
+			global::w.EtcFunction.SetNextKarteNo(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			FormHidingEventRaise(this, null);
 		}
@@ -750,7 +750,7 @@ namespace EvviZo
 			if (dlg.ShowDialog(this) != System.Windows.Forms.DialogResult.OK) {
 				return;
 			}
-			bool listFlag = global::w.ClinicSettings.xis();
+			bool listFlag = global::w.ClinicSettings.IsUseSugodaseCR();
 			if (listFlag) {
 				AddedKarteNoList_at_AddButton.Clear();
 			}
@@ -760,12 +760,12 @@ namespace EvviZo
 			DispVisitorList();
 			global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrq()));
 			if (listFlag) {
-				global::w.EtcFunction.a(AddedKarteNoList_at_AddButton);
+				global::w.EtcFunction.OutputSugodaseCR(AddedKarteNoList_at_AddButton);
 			}
-			if (global::w.ClinicSettings.xix()) {
-				global::w.EtcFunction.xfr(dlg.cust_no);
+			if (global::w.ClinicSettings.IsUseLaboQualCR()) {
+				global::w.EtcFunction.OutputLaboQualCR(dlg.cust_no);
 			}
-			if (global::w.ClinicSettings.xjc()) {
+			if (global::w.ClinicSettings.IsUsePeppy()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
@@ -775,13 +775,13 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
+						global::w.EtcFunction.OutputPeppy(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
 				}
 			}
-			if (global::w.ClinicSettings.xkh()) {
+			if (global::w.ClinicSettings.IsUseRecordInfoFile()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
@@ -791,7 +791,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
+						global::w.EtcFunction.CreateRecordInfoFile(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -809,7 +809,7 @@ namespace EvviZo
 				com.Transaction = con.BeginTransaction();
 				try {
 					string now = DateAndTime.Now.ToString((string)global::g.kk.zfl());
-					com.CommandText = global::w.EtcFunction.xhe(com, cust_no, cust_name_family, cust_name_first, now);
+					com.CommandText = global::w.EtcFunction.BuildCustomerInsertSql(com, cust_no, cust_name_family, cust_name_first, now);
 					com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 					int customer_id = Conversions.ToInteger(com.ExecuteScalar());
 
@@ -842,7 +842,7 @@ namespace EvviZo
 						AddedKarteNoList_at_AddButton.Add(karte_no);
 					}
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
-						com.CommandText = global::w.EtcFunction.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.EtcFunction.BuildPetInsertSql(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();
@@ -880,7 +880,7 @@ namespace EvviZo
 			if (dlg.ShowDialog(this) != System.Windows.Forms.DialogResult.OK) {
 				return;
 			}
-			bool listFlag = global::w.ClinicSettings.xis();
+			bool listFlag = global::w.ClinicSettings.IsUseSugodaseCR();
 			if (listFlag) {
 				AddedKarteNoList_at_AddButton.Clear();
 			}
@@ -888,22 +888,22 @@ namespace EvviZo
 				return;
 			}
 			int customer_id = Conversions.ToInteger(dlg.customer_id);
-			if (global::w.EtcFunction.F(customer_id)) {
+			if (global::w.EtcFunction.HasVisitMemo(customer_id)) {
 				dlg.Visible = false;
 				DispVisitorList();
-				global::w.EtcFunction.xin(customer_id);
+				global::w.EtcFunction.ShowVisitMemoList(customer_id);
 				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrj()));
 			} else {
 				global::w.EtcFunction.ShowNotice(((string)global::g.kk.agrj()));
 				DispVisitorList();
 			}
 			if (listFlag) {
-				global::w.EtcFunction.a(AddedKarteNoList_at_AddButton);
+				global::w.EtcFunction.OutputSugodaseCR(AddedKarteNoList_at_AddButton);
 			}
-			if (global::w.ClinicSettings.xix()) {
-				global::w.EtcFunction.xgb(Conversions.ToInteger(dlg.customer_id));
+			if (global::w.ClinicSettings.IsUseLaboQualCR()) {
+				global::w.EtcFunction.OutputLaboQualCR(Conversions.ToInteger(dlg.customer_id));
 			}
-			if (global::w.ClinicSettings.xjc()) {
+			if (global::w.ClinicSettings.IsUsePeppy()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqf()) + Conversions.ToString(Conversions.ToInteger(dlg.customer_id)) + ((string)global::g.kk.yqa());
@@ -913,13 +913,13 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.rqu(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
+						global::w.EtcFunction.OutputPeppy(Conversions.ToInteger(row[(string)global::g.kk.yha()]));
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
 				}
 			}
-			if (global::w.ClinicSettings.xkh()) {
+			if (global::w.ClinicSettings.IsUseRecordInfoFile()) {
 				try {
 					DataTable tbl = new DataTable();
 					string SQL = ((string)global::g.kk.aaty()) + global::w.ac.TBL_PETDATA + ((string)global::g.kk.aaqe()) + SqlText(dlg.cust_no) + ((string)global::g.kk.aapp());
@@ -929,7 +929,7 @@ namespace EvviZo
 					}
 					foreach (DataRow row in tbl.Rows)
 					{
-						global::w.EtcFunction.a(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
+						global::w.EtcFunction.CreateRecordInfoFile(Conversions.ToInteger(row[(string)global::g.kk.yha()]), 1);
 						System.Threading.Thread.Sleep(10);
 					}
 				} catch (Exception) {
@@ -961,7 +961,7 @@ namespace EvviZo
 					List<string> karteNos = GetNextKarteNoList(customer_id, pet_name_list.Count);
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
 						string karte_no = karteNos[idx];
-						com.CommandText = global::w.EtcFunction.a(com, customer_id, karteNos[idx], pet_name_list[idx], now);
+						com.CommandText = global::w.EtcFunction.BuildPetInsertSql(com, customer_id, karteNos[idx], pet_name_list[idx], now);
 						com.CommandText = com.CommandText + ((string)global::g.kk.yyi());
 						int pet_id = Conversions.ToInteger(com.ExecuteScalar());
 						VisitorDataSet visitor = new VisitorDataSet();
@@ -1803,7 +1803,7 @@ namespace EvviZo
 
 		private void c1tab_reception_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
-			global::w.EtcFunction.h();
+			global::w.EtcFunction.BeforeModeChange();
 
 			if (e.NewIndex == 0) {
 				//受付
@@ -1831,7 +1831,7 @@ namespace EvviZo
 
 		private void DispVisitorList(DateTime date)
 		{
-			if (!global::w.ClinicSettings.xje()) {
+			if (!global::w.ClinicSettings.IsUseEparkReception()) {
 				this.DispVisitorList_B(date);
 			} else {
 				this.DispVisitorList_A(date);

@@ -64,7 +64,7 @@ namespace EvviZo
         /// <param name="e"></param>
         private void btn_home_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             global::w.EtcFunction.EraseNotice();
             // The mode is set before FormHiding fires, so the parent reads the new mode when it
             // reacts.
@@ -79,7 +79,7 @@ namespace EvviZo
         /// <param name="e"></param>
         private void btn_back_Click(object sender, EventArgs e)
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
             // The back button's Tag holds the mode number of the screen to return to, which is
             // then handed to the main window.
             int fromPage = Conversions.ToInteger(btn_back.Tag);
@@ -455,16 +455,16 @@ namespace EvviZo
             {
                 // The reminder tool is only started when its file exists. Otherwise the path is
                 // shown and nothing runs.
-                if (!File.Exists(global::w.EtcFunction.rqi))
+                if (!File.Exists(global::w.EtcFunction.helper_app_path))
                 {
-                    string msg = "" + global::w.EtcFunction.rqi + "";
+                    string msg = "" + global::w.EtcFunction.helper_app_path + "";
                     MessageBox.Show(msg, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return;
                 }
                 // The wait cursor is reset in finally, so it is restored after an error as well as
                 // after the launch.
                 this.Cursor = Cursors.WaitCursor;
-                global::w.EtcFunction.rqx();
+                global::w.EtcFunction.StartHelperApp();
             }
             catch (Exception ex)
             {

@@ -163,7 +163,7 @@ namespace EvviZo {
 		private void FlushErrorLog()
 		{
 			if (this.builder != null) {
-				global::w.EtcFunction.xho(this.builder.ToString());
+				global::w.EtcFunction.LogError(this.builder.ToString());
 				this.builder.Clear();
 				this.builder = null;
 			}

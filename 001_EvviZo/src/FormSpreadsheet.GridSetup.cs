@@ -23,7 +23,7 @@ namespace EvviZo {
             string msg = "";
 
             // Yyyymm項目のバリチェック
-            if (global::w.EtcFunction.a(txbYyyyMm.Text, ref msg)) {
+            if (global::w.EtcFunction.CheckDate(txbYyyyMm.Text, ref msg)) {
                 txbYyyyMm.Text = Conversions.ToDate(txbYyyyMm.Text).ToString((string)global::g.kk.ydn());
                 RefreshSheet(false);
             }
@@ -153,7 +153,7 @@ namespace EvviZo {
         }
 
         private void ButtonMode_GotFocus(object sender, EventArgs e) {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
 
             if (modeButton != null) {
                 modeButton.UseVisualStyleBackColor = true;
@@ -206,7 +206,7 @@ namespace EvviZo {
         }
 
         private void btnShosai_GotFocus(object sender, EventArgs e) {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
 
             if (detailButton != null) {
                 detailButton.UseVisualStyleBackColor = true;

@@ -432,7 +432,7 @@ namespace EvviZo
 			if (_sendBuffer.Count > 2 && _sendBuffer[_sendBuffer.Count - 2] == 13 & _sendBuffer[_sendBuffer.Count - 1] == 10)
 			{
 				_sendText = Encoding.GetEncoding(global::g.kk.adnr()).GetString(_sendBuffer.ToArray());
-				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _sendText);
+				global::w.EtcFunction.WriteTextLog(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _sendText);
 				if (_sendText.StartsWith(global::g.kk.adnv()))
 				{
 					// DataReceived runs on a worker thread, so display work is marshalled to the
@@ -459,7 +459,7 @@ namespace EvviZo
 			if (_lastBuffer.Count > 2 && _lastBuffer[_lastBuffer.Count - 2] == 13 & _lastBuffer[_lastBuffer.Count - 1] == 10)
 			{
 				_lastTelNo = Encoding.GetEncoding(global::g.kk.adnr()).GetString(_lastBuffer.ToArray());
-				global::w.EtcFunction.xii(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _lastTelNo);
+				global::w.EtcFunction.WriteTextLog(DateAndTime.Now.ToString(global::g.kk.adns()) + global::g.kk.adnt() + _lastTelNo);
 				if (_lastTelNo.StartsWith(global::g.kk.adnu()))
 				{
 					Invoke(new Delegate_DispCalling(this.ShowIncomingCall), _lastTelNo);
@@ -508,7 +508,7 @@ namespace EvviZo
 			{
 
 				string sIp = global::g.kk.adju();
-				string sPort = global::w.ClinicSettings.rth();
+				string sPort = global::w.ClinicSettings.GetUdpPort();
 				// The payload is sHai16 and sCno joined by the separator from zae(), sent as
 				// UTF-8; send failures are swallowed.
 				var byt = System.Text.Encoding.UTF8.GetBytes(sHai16 + global::g.kk.zae() + sCno);
@@ -552,7 +552,7 @@ namespace EvviZo
 			string sPort = "";
 			try
 			{
-				sPort = global::w.ClinicSettings.rth();
+				sPort = global::w.ClinicSettings.GetUdpPort();
 				System.Net.IPEndPoint iep = new System.Net.IPEndPoint(System.Net.IPAddress.Any, Conversions.ToInteger(sPort));
 				_udpClient = new System.Net.Sockets.UdpClient(iep);
 				_udpClient.BeginReceive(new System.AsyncCallback(this.UdpReceiveCallback), _udpClient);

@@ -303,7 +303,7 @@ namespace EvviZo
 			// before the work starts.
 			if (ClinicSettings.xjk())
 			{
-				EtcFunction.xhx(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
+				EtcFunction.WriteLog(Conversions.ToString(Operators.AddObject(DateAndTime.Now.ToString(kk.aaoa()), kk.abpy())));
 				Splash.AddLog(kk.abpz());
 				// ClinicSettings.I() runs before the guarded call, so it is not covered by the message box
 				// below.
@@ -646,7 +646,7 @@ namespace EvviZo
 			{
 				if (form._displayPort != null && form._displayPort.IsOpen)
 				{
-					string terminal = ClinicSettings.S();
+					string terminal = ClinicSettings.GetCallerIdTerminal();
 					if (Operators.CompareString(terminal, ac.ALOHA, false) == 0)
 					{
 						form._line1Buffer.Clear();
@@ -707,7 +707,7 @@ namespace EvviZo
 			{
 				// The terminal type is checked when the dialog is created. Changing it later does
 				// not change an open dialog.
-				bool isAloha = Operators.CompareString(ClinicSettings.S(), ac.ALOHA, false) == 0;
+				bool isAloha = Operators.CompareString(ClinicSettings.GetCallerIdTerminal(), ac.ALOHA, false) == 0;
 				if (form._callingHistoryDialog == null)
 				{
 					form._callingHistoryDialog = new DialogCallingHistory(form, form._isCalling, isAloha);

@@ -5,16 +5,16 @@ namespace EvviZo
     /// </summary>
     internal static class TSD_COMMON_FUNCTION
     {
-        // Leaving the screen: what every screen does before it hands back (w.EtcFunction.h).
+        // Leaving the screen: what every screen does before it hands back (w.EtcFunction.BeforeModeChange).
         internal static void slback()
         {
-            global::w.EtcFunction.h();
+            global::w.EtcFunction.BeforeModeChange();
         }
 
         // A typed date: true when it reads as a date, else message says why.
         internal static bool str2cal(string text, ref string message)
         {
-            return global::w.EtcFunction.a(text, ref message);
+            return global::w.EtcFunction.CheckDate(text, ref message);
         }
     }
 }

@@ -8,76 +8,45 @@ namespace w
     // The rest of w.ClinicSettings: its tables and names, and members its callers use.
     internal static partial class ClinicSettings
     {
-        // Master and setting tables, filled by the Load methods (the pet tables are those of
-        // ClinicSettings.cs, read here under their other names).
-        internal static DataTable rrb;
+        // Master and setting tables, filled by the Load methods.
+        internal static DataTable dtPostcardSetting;
 
-        internal static DataTable rrn
-        {
-            get { return dtPetChara; }
-            set { dtPetChara = value; }
-        }
+        internal static DataTable dtBloodEval;
 
-        internal static DataTable rro
-        {
-            get { return dtPetBuild; }
-            set { dtPetBuild = value; }
-        }
+        internal static DataTable dtBloodFinding;
 
-        internal static DataTable rrp
-        {
-            get { return dtPetDietary; }
-            set { dtPetDietary = value; }
-        }
+        internal static DataTable dtInsInfo;
 
-        internal static DataTable rrq
-        {
-            get { return dtPetFeedlot; }
-            set { dtPetFeedlot = value; }
-        }
+        internal static DataTable dtInsPlan;
 
-        internal static DataTable rrr
-        {
-            get { return dtPetLikefood; }
-            set { dtPetLikefood = value; }
-        }
+        internal static DataTable dtCheetsSeq;
 
-        internal static DataTable rrs;
+        internal static DataTable dtNd;
 
-        internal static DataTable rrt;
+        internal static DataTable dtReserveLabel;
 
-        internal static DataTable rru;
+        internal static DataTable dtUserFlag;
 
-        internal static DataTable rrv;
+        internal static DataTable dtSysCoordinate;
 
-        internal static DataTable rrw;
+        internal static DataTable dtDeadLost;
 
-        internal static DataTable rrx;
+        internal static DataTable dtConvertLANKind;
 
-        internal static DataTable rrz;
+        internal static DataTable dtSysColor;
 
-        internal static DataTable rsa;
+        internal static DataTable dtLmt;
 
-        internal static DataTable rsb;
+        internal static DataTable dtSysSetting;
 
-        internal static DataTable rsc;
-
-        internal static DataTable rsf;
-
-        internal static DataTable rsg;
-
-        internal static DataTable rsh;
-
-        internal static DataTable rsi;
-
-        internal static DataTable rsj;
+        internal static DataTable dtPC;
 
         internal static DataTable rsu;
 
         // Registry groups and text pieces (hidden names).
-        internal static string rry = Conversions.ToString(global::g.kk.bzip());
+        internal static string m_strNdRegGroup = Conversions.ToString(global::g.kk.bzip());
 
-        internal static string rsk = Conversions.ToString(global::g.kk.bziq());
+        internal static string m_strHandyStartRegGroup = Conversions.ToString(global::g.kk.bziq());
 
         internal static string rsq = Conversions.ToString(global::g.kk.bzir());
 
@@ -89,60 +58,39 @@ namespace w
 
         internal static string rsp = Conversions.ToString(global::g.kk.bziv());
 
-        internal static string rsr = Conversions.ToString(global::g.kk.bziw());
+        internal static string m_strRecordInfoSection = Conversions.ToString(global::g.kk.bziw());
 
-        // Cached settings section (see xkh).
-        internal static string rss;
-
-        /// <summary>
-        /// The settings text of this PC: the lines GetSetting reads from the database.
-        /// </summary>
-        internal static string xkc()
-        {
-            return GetSetting();
-        }
-
-        internal static string xkr()
-        {
-            return GetSetting();
-        }
+        // Cached settings section (see IsUseRecordInfoFile).
+        internal static string m_strRecordInfoSettings;
 
         /// <summary>
-        /// Code of a pet kind by its name (see GetPetKindCode); -1 when unknown.
-        /// </summary>
-        internal static int c(string kind_name)
-        {
-            return GetPetKindCode(kind_name);
-        }
-
-        /// <summary>
-        /// Loads the clinic's option settings (see ClinicSettings.ё.LoadClinicOption).
+        /// Loads the clinic's option settings (see ClinicSettings.Impl.LoadClinicOption).
         /// </summary>
         internal static void LoadClinicOptionFromDB()
         {
-            ё.LoadClinicOption();
+            Impl.LoadClinicOption();
         }
 
-        // The Regius and VitaCR output settings are records 3 and 4 of ClinicSettings.ё (same order as ClinicSettings.cs).
+        // The Regius and VitaCR output settings are records 3 and 4 of ClinicSettings.Impl (same order as ClinicSettings.cs).
         internal static string GetRegiusOutputPath()
         {
-            return ё.GetRecord3Path();
+            return Impl.GetRecord3Path();
         }
 
         internal static string GetVitaCROutputPath()
         {
-            return ё.GetRecord4Path();
+            return Impl.GetRecord4Path();
         }
 
         internal static int GetVitaCROutput()
         {
-            return ё.GetRecord4DeviceNo();
+            return Impl.GetRecord4DeviceNo();
         }
 
-        // Settings read from the settings text (t), in the shape of xjn, n and xjg.
+        // Settings read from the settings text (GetSettingValue), in the shape of xjn, GetNumberPrefix and GetNumberLength.
         internal static bool d()
         {
-            string text = t((string)global::g.kk.bzix());
+            string text = GetSettingValue((string)global::g.kk.bzix());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -154,7 +102,7 @@ namespace w
 
         internal static bool xip()
         {
-            string text = t((string)global::g.kk.bziy());
+            string text = GetSettingValue((string)global::g.kk.bziy());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -166,7 +114,7 @@ namespace w
 
         internal static bool xjk()
         {
-            string text = t((string)global::g.kk.bziz());
+            string text = GetSettingValue((string)global::g.kk.bziz());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -178,7 +126,7 @@ namespace w
 
         internal static bool xks()
         {
-            string text = t((string)global::g.kk.bzja());
+            string text = GetSettingValue((string)global::g.kk.bzja());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -188,9 +136,9 @@ namespace w
             return enabled;
         }
 
-        internal static bool xiq()
+        internal static bool IsFcrIdZeroPadded()
         {
-            string text = t((string)global::g.kk.bzjb());
+            string text = GetSettingValue((string)global::g.kk.bzjb());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -200,9 +148,9 @@ namespace w
             return enabled;
         }
 
-        internal static bool xjp()
+        internal static bool IsRegiusIdZeroPadded()
         {
-            string text = t((string)global::g.kk.bzjc());
+            string text = GetSettingValue((string)global::g.kk.bzjc());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -212,9 +160,9 @@ namespace w
             return enabled;
         }
 
-        internal static bool xjq()
+        internal static bool IsVitaCRIdZeroPadded()
         {
-            string text = t((string)global::g.kk.bzjd());
+            string text = GetSettingValue((string)global::g.kk.bzjd());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -224,9 +172,9 @@ namespace w
             return enabled;
         }
 
-        internal static bool xji()
+        internal static bool IsUseVfd()
         {
-            string text = t((string)global::g.kk.bzje());
+            string text = GetSettingValue((string)global::g.kk.bzje());
             bool enabled = false;
             if (Operators.CompareString(text, "", false) != 0)
             {
@@ -236,28 +184,28 @@ namespace w
             return enabled;
         }
 
-        internal static string S()
+        internal static string GetCallerIdTerminal()
         {
-            string value = t((string)global::g.kk.bzjf());
+            string value = GetSettingValue((string)global::g.kk.bzjf());
             return value;
         }
 
         internal static string X()
         {
-            string value = t((string)global::g.kk.bzjg());
+            string value = GetSettingValue((string)global::g.kk.bzjg());
             return value;
         }
 
-        internal static string xkp()
+        internal static string GetVfdComPort()
         {
-            string value = t((string)global::g.kk.bzjh());
+            string value = GetSettingValue((string)global::g.kk.bzjh());
             return value;
         }
 
         internal static int h()
         {
             int number = 0;
-            string text = t((string)global::g.kk.bzji()).Trim();
+            string text = GetSettingValue((string)global::g.kk.bzji()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);
@@ -265,10 +213,10 @@ namespace w
             return number;
         }
 
-        internal static int H()
+        internal static int GetVfdOutputMode()
         {
             int number = 0;
-            string text = t((string)global::g.kk.bzjj()).Trim();
+            string text = GetSettingValue((string)global::g.kk.bzjj()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);
@@ -279,7 +227,7 @@ namespace w
         internal static int rtd()
         {
             int number = 0;
-            string text = t((string)global::g.kk.bzjk()).Trim();
+            string text = GetSettingValue((string)global::g.kk.bzjk()).Trim();
             if (Versioned.IsNumeric(text))
             {
                 number = Conversions.ToInteger(text);

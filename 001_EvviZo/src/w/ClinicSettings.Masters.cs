@@ -12,19 +12,12 @@ namespace w
     {
         internal static void LoadReserveOptionFromDB()
         {
-            ClinicSettings.ё.LoadClinicOption();
+            ClinicSettings.Impl.LoadClinicOption();
         }
 
         internal static void LoadDeadLost()
         {
-            ClinicSettings.ё.LoadDeadLost();
-        }
-
-        // The name the e-karte's print dialogs (FormPrintSettingCertificate, DialogPrintSettingBloodCerti) use for the
-        // whole staff list.
-        internal static string[] w()
-        {
-            return GetStaffs();
+            ClinicSettings.Impl.LoadDeadLost();
         }
 
         // The name FormPrintSettingKensaGraph uses for the list its approver combo offers besides the director and the veterinarians: the whole staff.
@@ -33,8 +26,8 @@ namespace w
             return GetStaffs();
         }
 
-        // Insurer (y) and plan (rsy) names of an insurance plan code.
-        internal static string y(string plan_code)
+        // Insurer (GetInsCorpName) and plan (GetInsPlanName) names of an insurance plan code.
+        internal static string GetInsCorpName(string plan_code)
         {
             if (string.IsNullOrEmpty(plan_code))
             {
@@ -43,17 +36,17 @@ namespace w
             return GetInsInfoFromPlanCode(plan_code);
         }
 
-        internal static string rsy(string plan_code)
+        internal static string GetInsPlanName(string plan_code)
         {
             if (string.IsNullOrEmpty(plan_code))
             {
                 return "";
             }
-            if (rrv == null)
+            if (dtInsPlan == null)
             {
                 LoadInsPlan();
             }
-            DataRow[] rows = rrv.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
+            DataRow[] rows = dtInsPlan.Select(ac.COL_PLAN_CODE + " = '" + plan_code.Replace("'", "''") + "'");
             if (rows.Length == 0 || Information.IsDBNull(rows[0][ac.COL_PLAN_NAME]))
             {
                 return "";
@@ -91,7 +84,7 @@ namespace w
         }
 
         // The clinic option row the option getters read.
-        internal partial class ё
+        internal partial class Impl
         {
             internal static DataTable GetOptionTable()
             {

@@ -12,24 +12,24 @@ namespace w
 	// as CSV or workbook, the print trace, and other programs started.
 	static partial class EtcFunction
 	{
-		// FCR and Regius links: the customer and pet go out in the files ә.WriteFcrFile and
-		// ә.WriteRegiusFile write (patient = karte no, family name = owner, first name = pet).
+		// FCR and Regius links: the customer and pet go out in the files Impl.WriteFcrFile and
+		// Impl.WriteRegiusFile write (patient = karte no, family name = owner, first name = pet).
 		internal static bool OutputFcr(string karte_no, string cust_name, string cust_name_ruby, string pet_name, string pet_name_ruby, string birthday, string sex)
 		{
-			return ә.WriteFcrFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
+			return Impl.WriteFcrFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
 		internal static bool OutputRegius(string karte_no, string cust_name, string cust_name_ruby, string pet_name, string pet_name_ruby, string birthday, string sex)
 		{
-			return ә.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
+			return Impl.WriteRegiusFile(karte_no, cust_name, cust_name_ruby, pet_name, pet_name_ruby, birthday, sex);
 		}
 
-		// The CR link (ClinicSettings.xis) for every karte added at once, as FormCustInfo sends one (xfb).
-		internal static void a(List<string> karte_nos)
+		// The CR link (ClinicSettings.IsUseSugodaseCR) for every karte added at once, as FormCustInfo sends one (OutputSugodaseCR).
+		internal static void OutputSugodaseCR(List<string> karte_nos)
 		{
 			foreach (string karte_no in karte_nos)
 			{
-				xfb(karte_no);
+				OutputSugodaseCR(karte_no);
 			}
 		}
 
@@ -125,10 +125,10 @@ namespace w
 			}
 		}
 
-		// Starts the reminder tool (its path is rqi).
-		internal static void rqx()
+		// Starts the reminder tool (its path is helper_app_path).
+		internal static void StartHelperApp()
 		{
-			System.Diagnostics.Process.Start(rqi);
+			System.Diagnostics.Process.Start(helper_app_path);
 		}
 	}
 }

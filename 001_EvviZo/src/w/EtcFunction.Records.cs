@@ -22,7 +22,7 @@ namespace w
 
 		// INSERT of a new customer / pet (the caller appends the id query); the same statements
 		// as FormReceptionEpark.BuildInsertCustomerSql / BuildInsertPetSql, stamped with now.
-		internal static string xhe(System.Data.SqlClient.SqlCommand cmd, string cust_no, string cust_name_family, string cust_name_first, string now)
+		internal static string BuildCustomerInsertSql(System.Data.SqlClient.SqlCommand cmd, string cust_no, string cust_name_family, string cust_name_first, string now)
 		{
 			cmd.Parameters.Clear();
 			System.Text.StringBuilder sb = new System.Text.StringBuilder();
@@ -50,7 +50,7 @@ namespace w
 			return sb.ToString();
 		}
 
-		internal static string a(System.Data.SqlClient.SqlCommand cmd, int customer_id, string karte_no, string pet_name, string now)
+		internal static string BuildPetInsertSql(System.Data.SqlClient.SqlCommand cmd, int customer_id, string karte_no, string pet_name, string now)
 		{
 			string cust_no = karte_no.Split('-')[0];
 			cmd.Parameters.Clear();
@@ -79,25 +79,25 @@ namespace w
 		// A spec can be edited here when no other PC holds its lock.
 		internal static bool LockSpec(int spec_id)
 		{
-			return !ә.IsSpecLockedByOthers(spec_id, global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname);
+			return !Impl.IsSpecLockedByOthers(spec_id, global::EvviZo.My.MyProject.Forms.MDIParentStart.m_pc_nickname);
 		}
 
 		// Tells who holds the lock of the spec (and lets it be released).
 		internal static void ShowLockingMsg(int spec_id)
 		{
-			ә.CheckSpecLock(spec_id);
+			Impl.CheckSpecLock(spec_id);
 		}
 
 		// Another PC holds the lock of the spec.
 		internal static bool IsLocking_AnotherUser(int spec_id, string address)
 		{
-			return ә.IsSpecLockedByOthers(spec_id, address);
+			return Impl.IsSpecLockedByOthers(spec_id, address);
 		}
 
 		// Releases this PC's lock of the spec.
 		internal static void UnLockSpec(int spec_id)
 		{
-			ә.DeleteOwnSpecLock(spec_id);
+			Impl.DeleteOwnSpecLock(spec_id);
 		}
 	}
 }

@@ -62,7 +62,7 @@ namespace w
             } catch (Exception ex) {
                 ProjectData.SetProjectError(ex);
                 MessageBox.Show(kk.abak() + ex.Message, kk.aaca(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                 ProjectData.ClearProjectError();
                 return false;
             }
@@ -70,10 +70,10 @@ namespace w
             // sale header.
             if (table.Rows.Count > 0) {
                 string slipNo = Conversions.ToString(table.Rows[0][kk.abal()]);
-                // When ClinicSettings.xiy() returns 4, the second character of each detail code is removed,
+                // When ClinicSettings.GetSalesExportType() returns 4, the second character of each detail code is removed,
                 // for example "A1234" becomes "A234". Codes shorter than 2 characters throw and
                 // end the export.
-                bool removeSecondChar = ClinicSettings.xiy() == 4;
+                bool removeSecondChar = ClinicSettings.GetSalesExportType() == 4;
                 StringBuilder output = new StringBuilder();
                 try {
                     string recordKind = kk.abam(), slipValue = slipNo, headerValue1;
@@ -158,11 +158,11 @@ namespace w
                 } catch (Exception ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abak() + ex.Message, kk.abaw(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 }
-                string outputDirectory = ClinicSettings.Y();
+                string outputDirectory = ClinicSettings.GetSalesExportFolder();
                 try {
                     // The output folder is created on first use. A failure here stops the export
                     // before any file is opened.
@@ -172,7 +172,7 @@ namespace w
                 } catch (Exception ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abak() + ex.Message, kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 }
@@ -190,36 +190,36 @@ namespace w
                     // File-in-use and permission errors get their own messages naming the folder.
                     // Anything else shows the raw exception message.
                     MessageBox.Show(kk.abaz() + outputDirectory + kk.abba(), kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 } catch (UnauthorizedAccessException ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abaz() + outputDirectory + kk.abbb(), kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 } catch (Exception ex) {
                     ProjectData.SetProjectError(ex);
                     MessageBox.Show(kk.abak() + ex.Message, kk.abax(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-                    xho(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
+                    LogError(ex.Message + kk.ypq() + ex.StackTrace + kk.ypq());
                     ProjectData.ClearProjectError();
                     return false;
                 }
             } else {
                 // No rows means no file is written. The sales id is logged and false is returned,
                 // without a message box.
-                xho(kk.abbc() + Conversions.ToString(salesId) + kk.abbd());
+                LogError(kk.abbc() + Conversions.ToString(salesId) + kk.abbd());
                 return false;
             }
             return true;
         }
         /// <summary>
-        /// Accepts a number only under the two lengths set by the setting from ClinicSettings.xjg(), 16 or 14.
+        /// Accepts a number only under the two lengths set by the setting from ClinicSettings.GetNumberLength(), 16 or 14.
         /// Any other setting leaves the result false for every input.
         /// </summary>
         internal static bool IsValidNumber(string number) {
-            int expectedLength = ClinicSettings.xjg();
+            int expectedLength = ClinicSettings.GetNumberLength();
             bool result = false;
             // 16-digit mode. The raw input must already be 16 characters before any cleanup. After
             // the cleanup below it must still be 16 characters and must not match the pattern.
@@ -241,7 +241,7 @@ namespace w
                 // 16-digit mode. Any other length stays false.
                 switch (number.Length - 14) {
                     case 0:
-                        string prefixList = ClinicSettings.k();
+                        string prefixList = ClinicSettings.GetNumberPrefixList();
                         // An empty prefix setting accepts every 14-character number. Otherwise the
                         // number must start with one of the listed prefixes, compared after
                         // trimming each entry. The comparison is case- and culture-sensitive, as
@@ -361,13 +361,13 @@ namespace w
                                     continue;
                                 }
                                 string[] columns = Strings.Split(line, kk.ypl(), -1, CompareMethod.Binary);
-                                // Only lines with at least rpb fields are loaded. Shorter lines
-                                // are dropped silently, and fields beyond rpb are ignored. rpb
+                                // Only lines with at least spec_import_field_count fields are loaded. Shorter lines
+                                // are dropped silently, and fields beyond spec_import_field_count are ignored. spec_import_field_count
                                 // must not exceed the 26 columns from CreateDataTable, or Rows.Add
                                 // throws and the catch below shows the error.
-                                if (columns.Length >= rpb) {
+                                if (columns.Length >= spec_import_field_count) {
                                     System.Collections.Generic.List<object> values = new System.Collections.Generic.List<object>();
-                                    int first = 0, last = checked(rpb - 1), columnIndex = first;
+                                    int first = 0, last = checked(spec_import_field_count - 1), columnIndex = first;
                                     for (; columnIndex <= last; columnIndex = checked(columnIndex + 1)) {
                                         values.Add(columns[columnIndex]);
                                     }
@@ -385,7 +385,7 @@ namespace w
                 }
             } finally {
                 if (File.Exists(outputPath)) {
-                    xfq(outputPath);
+                    DeleteWorkFile(outputPath);
                 }
             }
         }
@@ -446,7 +446,7 @@ namespace w
         internal static string ExtractNumber(string code) {
             string result = "";
             try {
-                string prefixSetting = ClinicSettings.n();
+                string prefixSetting = ClinicSettings.GetNumberPrefix();
                 string head = code.Substring(0, 2);
                 string middle = code.Substring(6, 4);
                 string marker = code.Substring(43, 1);
@@ -575,7 +575,7 @@ namespace w
         internal static bool IsRegistryFlagSet() {
             bool result = false;
             try {
-                string value = GetRegValue(kk.zac(), rpc, "");
+                string value = GetRegValue(kk.zac(), registry_flag_name, "");
                 if (Operators.CompareString(value, kk.zaf(), false) == 0) {
                     result = true;
                 } else {
