@@ -47,15 +47,15 @@ namespace EvviZo
                     // strSQL is placed into the command text as is, with no parameters, so any
                     // quoting it needs must already be in the string.
                     dbCommand.CommandText =  g.kk.aisb() + strSQL +  g.kk.zjl();
-                    // this.ouu is replaced before the query runs, so a failed query leaves it as
+                    // this.ImportTable is replaced before the query runs, so a failed query leaves it as
                     // an empty table, not the previous result.
-                    this.ouu = new DataTable();
+                    this.ImportTable = new DataTable();
                     try
                     {
                         DbDataReader dataReader = dbCommand.ExecuteReader();
                         try
                         {
-                            this.ouu.Load(dataReader);
+                            this.ImportTable.Load(dataReader);
                         }
                         finally
                         {
@@ -88,7 +88,7 @@ namespace EvviZo
             // A query that succeeds with no rows is run again with a different value for the
             // g.kk.airz() setting; the first row of that second result only decides whether a
             // header row is built, its values are never copied.
-            if (result && this.ouu.Rows.Count == 0)
+            if (result && this.ImportTable.Rows.Count == 0)
             {
                 DataTable dataTable = new DataTable();
                 try
@@ -145,13 +145,13 @@ namespace EvviZo
                 {
                     // The added row holds the first query's column names, not data, so an empty
                     // sheet still shows its headings as one row.
-                    DataRow dataRow = this.ouu.NewRow();
+                    DataRow dataRow = this.ImportTable.NewRow();
                     int num = 0;
-                    int num2 = checked(this.ouu.Columns.Count - 1);
+                    int num2 = checked(this.ImportTable.Columns.Count - 1);
                     int num3 = num;
                     while (num3 <= num2)
                     {
-                        string text = this.ouu.Columns[num3].ColumnName;
+                        string text = this.ImportTable.Columns[num3].ColumnName;
                         // A name equal to g.kk.abfo() followed by the one-based column position is
                         // written as an empty cell; for the third column the position is 3, so the
                         // name compared is g.kk.abfo() + "3".
@@ -169,12 +169,12 @@ namespace EvviZo
                         dataRow[num3] = text;
                         num3 = checked(num3 + 1);
                     }
-                    this.ouu.Rows.Add(dataRow);
+                    this.ImportTable.Rows.Add(dataRow);
                 }
             }
             // A single column whose first cell is DBNull is shown as a warning, but the method's
             // return value stays as it was.
-            if (this.ouu != null && this.ouu.Columns.Count == 1 && this.ouu.Rows.Count > 0 && System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(this.ouu.Rows[0][0]) is System.DBNull)
+            if (this.ImportTable != null && this.ImportTable.Columns.Count == 1 && this.ImportTable.Rows.Count > 0 && System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(this.ImportTable.Rows[0][0]) is System.DBNull)
             {
                 MessageBox.Show( g.kk.aise() + strSQL +  g.kk.aisf(),  g.kk.acio(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
@@ -332,14 +332,14 @@ namespace EvviZo
         }
         private void 日付FromLeave(object sender, EventArgs e)
         {
-            // this.ouw holds the value the box had on entry, which the Leave handlers restore when
+            // this.EnteredDateText holds the value the box had on entry, which the Leave handlers restore when
             // input is rejected.
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付1_from_Leave(object sender, EventArgs e)
         {
             TextBox textBox = (TextBox)sender;
-            // An empty box is accepted and left empty, and this.ouw is not cleared on this path.
+            // An empty box is accepted and left empty, and this.EnteredDateText is not cleared on this path.
             if (Operators.CompareString(textBox.Text, "", false) == 0)
             {
                 return;
@@ -349,20 +349,20 @@ namespace EvviZo
             if (CVer.DatePicker(textBox.Text, ref text))
             {
                 textBox.Text = Conversions.ToDate(textBox.Text).ToString( g.kk.ydn());
-                this.ouw = "";
+                this.EnteredDateText = "";
                 return;
             }
             DialogDefault defaultDialog = new DialogDefault(Conversions.ToString(text),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
             defaultDialog.ShowDialog(this);
             // The rejected text is replaced by the value saved on entry, then focus goes back so
             // the user must correct it.
-            textBox.Text = this.ouw;
-            this.ouw = "";
+            textBox.Text = this.EnteredDateText;
+            this.EnteredDateText = "";
             textBox.Focus();
         }
         private void 日付ToEnter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付1_to_Leave(object sender, EventArgs e)
         {
@@ -375,7 +375,7 @@ namespace EvviZo
             if (CVer.DatePicker(textBox.Text, ref text))
             {
                 textBox.Text = Conversions.ToDate(textBox.Text).ToString( g.kk.ydn());
-                this.ouw = "";
+                this.EnteredDateText = "";
                 return;
             }
             // This text is accepted in place of a date, and the box is then disabled, so the user
@@ -387,14 +387,14 @@ namespace EvviZo
             }
             DialogDefault defaultDialog = new DialogDefault(Conversions.ToString(text),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
             defaultDialog.ShowDialog(this);
-            textBox.Text = this.ouw;
-            this.ouw = "";
+            textBox.Text = this.EnteredDateText;
+            this.EnteredDateText = "";
             textBox.Focus();
         }
 
         private void 日付1fromEnter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB生年月日_from_Leave(object sender, EventArgs e)
         {
@@ -411,9 +411,9 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    // Focus is set before the old text is restored, and this.ouw is not cleared,
+                    // Focus is set before the old text is restored, and this.EnteredDateText is not cleared,
                     // unlike in the date-range handlers.
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -431,12 +431,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB生年月日_from_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB生年月日_to_Leave(object sender, EventArgs e)
         {
@@ -449,7 +449,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -463,16 +463,16 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付3_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         /// <summary>
         /// Same checks as the birth-date handlers: the 1950 to 2050 year range, rewriting into the
-        /// g.kk.ydn() format, and restoring this.ouw on rejection.
+        /// g.kk.ydn() format, and restoring this.EnteredDateText on rejection.
         /// </summary>
         private void TB日付3_Leave(object sender, EventArgs e)
         {
@@ -485,7 +485,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -499,12 +499,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付4_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付4_Leave(object sender, EventArgs e)
         {
@@ -517,7 +517,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -531,12 +531,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付5_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付5_Leave(object sender, EventArgs e)
         {
@@ -549,7 +549,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -563,12 +563,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付6_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付6_Leave(object sender, EventArgs e)
         {
@@ -581,7 +581,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -595,12 +595,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付7_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付7_Leave(object sender, EventArgs e)
         {
@@ -613,7 +613,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -627,12 +627,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付8_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
         private void TB日付8_Leave(object sender, EventArgs e)
         {
@@ -645,7 +645,7 @@ namespace EvviZo
                     DialogDefault defaultDialog = new DialogDefault( g.kk.abmy(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     defaultDialog.ShowDialog(this);
                     textBox.Focus();
-                    textBox.Text = this.ouw;
+                    textBox.Text = this.EnteredDateText;
                 }
                 else
                 {
@@ -659,12 +659,12 @@ namespace EvviZo
                      g.kk.abnb() + DateAndTime.Today.ToString( g.kk.abgt()) +  g.kk.abnc(),  g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 defaultDialog.ShowDialog(this);
                 textBox.Focus();
-                textBox.Text = this.ouw;
+                textBox.Text = this.EnteredDateText;
             }
         }
         private void TB日付9_Enter(object sender, EventArgs e)
         {
-            this.ouw = ((TextBox)sender).Text;
+            this.EnteredDateText = ((TextBox)sender).Text;
         }
     }
 }

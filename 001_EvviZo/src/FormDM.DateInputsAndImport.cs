@@ -56,7 +56,7 @@ namespace EvviZo
 
         /// <summary>
         /// Reformats a date from 1950 to 2050 into the ydn format. On a bad or out-of-range value
-        /// it shows a message and puts back the text saved in ouw.
+        /// it shows a message and puts back the text saved in EnteredDateText.
         /// </summary>
         private void txtUrikakeYMD_Validated(object sender, EventArgs e)
         {
@@ -68,8 +68,8 @@ namespace EvviZo
                     DialogDefault frm = new DialogDefault((string)global::g.kk.abmy(), (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     frm.ShowDialog(this);
                     ctrl.Focus();
-                    // ouw is not cleared here, unlike in the Leave handlers that use w.EtcFunction.a.
-                    ctrl.Text = ouw;
+                    // EnteredDateText is not cleared here, unlike in the Leave handlers that use w.EtcFunction.a.
+                    ctrl.Text = EnteredDateText;
                 }
                 else
                 {
@@ -84,14 +84,14 @@ namespace EvviZo
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
                 ctrl.Focus();
-                ctrl.Text = ouw;
+                ctrl.Text = EnteredDateText;
             }
         }
 
         private void txtKaiYMDF_Enter(object sender, EventArgs e)
         {
             // Saves the text on entry so the Leave handler can put it back if validation fails.
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtKaiYMDF_Leave(object sender, EventArgs e)
@@ -104,7 +104,7 @@ namespace EvviZo
                     DialogDefault frm = new DialogDefault((string)global::g.kk.abmy(), (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                     frm.ShowDialog(this);
                     ctrl.Focus();
-                    ctrl.Text = ouw;
+                    ctrl.Text = EnteredDateText;
                 }
                 else
                 {
@@ -117,13 +117,13 @@ namespace EvviZo
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
                 ctrl.Focus();
-                ctrl.Text = ouw;
+                ctrl.Text = EnteredDateText;
             }
         }
 
         private void txtKaiYMDT_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         /// <summary>
@@ -142,24 +142,24 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                // ouw is cleared once used, so a stale value cannot be restored in a later field.
-                ouw = "";
+                // EnteredDateText is cleared once used, so a stale value cannot be restored in a later field.
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                // The old text is restored before ouw is cleared; swapping these two lines would
+                // The old text is restored before EnteredDateText is cleared; swapping these two lines would
                 // blank the box.
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtC_IssueYMDF_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtC_IssueYMDF_Leave(object sender, EventArgs e)
@@ -174,21 +174,21 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtC_IssueYMDT_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtC_IssueYMDT_Leave(object sender, EventArgs e)
@@ -203,21 +203,21 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtC_TYMDF_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtC_TYMDF_Leave(object sender, EventArgs e)
@@ -232,21 +232,21 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtC_TYMDT_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtC_TYMDT_Leave(object sender, EventArgs e)
@@ -261,21 +261,21 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtC_SYMDF_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtC_SYMDF_Leave(object sender, EventArgs e)
@@ -290,21 +290,21 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtC_SYMDT_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtC_SYMDT_Leave(object sender, EventArgs e)
@@ -319,21 +319,21 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         private void txtP_KaiMDF_Enter(object sender, EventArgs e)
         {
-            ouw = ((TextBox)sender).Text;
+            EnteredDateText = ((TextBox)sender).Text;
         }
 
         private void txtP_KaiMDF_Leave(object sender, EventArgs e)
@@ -348,25 +348,25 @@ namespace EvviZo
             if (global::w.EtcFunction.a(ctrl.Text, ref strMsg))
             {
                 ctrl.Text = Conversions.ToDate(ctrl.Text).ToString((string)global::g.kk.ydn());
-                ouw = "";
+                EnteredDateText = "";
             }
             else
             {
                 DialogDefault frm = new DialogDefault(strMsg, (string)global::g.kk.yxp(), MessageBoxButtons.OK, SystemIcons.Exclamation);
                 frm.ShowDialog(this);
-                ctrl.Text = ouw;
-                ouw = "";
+                ctrl.Text = EnteredDateText;
+                EnteredDateText = "";
                 ctrl.Focus();
             }
         }
 
         /// <summary>
-        /// The Nyuka boxes save to oux rather than ouw, so they do not overwrite what the other
+        /// The Nyuka boxes save to EnteredNyukaDateText rather than EnteredDateText, so they do not overwrite what the other
         /// date boxes saved.
         /// </summary>
         private void txtNyukaYMDF_Enter(object sender, EventArgs e)
         {
-            oux = ((TextBox)sender).Text;
+            EnteredNyukaDateText = ((TextBox)sender).Text;
         }
 
         /// <summary>
@@ -382,28 +382,28 @@ namespace EvviZo
 
         private void txtNyukaYMDT_Enter(object sender, EventArgs e)
         {
-            oux = ((TextBox)sender).Text;
+            EnteredNyukaDateText = ((TextBox)sender).Text;
         }
 
         /// <summary>
-        /// Joins ouz and then ova into vnn, separated by yyn. The aipz item from ova is skipped
-        /// when ouz already holds it, so it is not shown twice.
+        /// Joins Vac1MedicList and then Vac2MedicList into VacMedicLabel, separated by yyn. The aipz item from Vac2MedicList is skipped
+        /// when Vac1MedicList already holds it, so it is not shown twice.
         /// </summary>
         private void ShowSelectedKinds(object sender, EventArgs e)
         {
             string strText = "";
-            for (int i = 0; i <= ouz.Count - 1; i++)
+            for (int i = 0; i <= Vac1MedicList.Count - 1; i++)
             {
                 // A separator goes in only once strText has content, so the result never starts
                 // with one.
                 string strSeparator = Operators.CompareString(strText, "", false) != 0 ? (string)global::g.kk.yyn() : "";
-                strText = strText + strSeparator + ouz[i];
+                strText = strText + strSeparator + Vac1MedicList[i];
             }
 
-            for (int i = 0; i <= ova.Count - 1; i++)
+            for (int i = 0; i <= Vac2MedicList.Count - 1; i++)
             {
-                string strItem = ova[i];
-                if (Operators.CompareString(strItem, (string)global::g.kk.aipz(), false) == 0 && ouz.Contains((string)global::g.kk.aipz()))
+                string strItem = Vac2MedicList[i];
+                if (Operators.CompareString(strItem, (string)global::g.kk.aipz(), false) == 0 && Vac1MedicList.Contains((string)global::g.kk.aipz()))
                 {
                     continue;
                 }
@@ -412,7 +412,7 @@ namespace EvviZo
                 strText = strText + strSeparator + strItem;
             }
 
-            vnn.Text = strText;
+            VacMedicLabel.Text = strText;
         }
 
         /// <summary>
@@ -455,7 +455,7 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// Builds ouu from a sheet whose row 0 holds the headers. Returns false and warns when
+        /// Builds ImportTable from a sheet whose row 0 holds the headers. Returns false and warns when
         /// there is only one header column or only a header row.
         /// </summary>
         private bool LoadExcelSheet(string fileName, XLSheet sheet)
@@ -481,13 +481,13 @@ namespace EvviZo
                 return false;
             }
 
-            // ouu is replaced only after the header check passes, so an early return leaves the
+            // ImportTable is replaced only after the header check passes, so an early return leaves the
             // previous table in place.
-            ouu = new DataTable();
+            ImportTable = new DataTable();
             for (int col = 0; col <= lastCol; col++)
             {
                 string strColumnName = sheet.GetCell(0, col) != null ? sheet.GetCell(0, col).Text : "";
-                ouu.Columns.Add(strColumnName, Type.GetType((string)global::g.kk.aayp()));
+                ImportTable.Columns.Add(strColumnName, Type.GetType((string)global::g.kk.aayp()));
             }
 
             int lastRow = sheet.Rows.Count - 1;
@@ -515,7 +515,7 @@ namespace EvviZo
             // is never left null.
             for (int row = 1; row <= lastRow; row++)
             {
-                DataRow dataRow = ouu.Rows.Add(new object[0]);
+                DataRow dataRow = ImportTable.Rows.Add(new object[0]);
                 for (int col = 0; col <= lastCol; col++)
                 {
                     dataRow[col] = sheet.GetCell(row, col) != null ? sheet.GetCell(row, col).Text : "";
@@ -526,7 +526,7 @@ namespace EvviZo
         }
 
         /// <summary>
-        /// Loads a delimited text file into ouu, with line 0 as the header. Returns false on too
+        /// Loads a delimited text file into ImportTable, with line 0 as the header. Returns false on too
         /// few lines or any exception, and says nothing in the exception case.
         /// </summary>
         private bool LoadCsvFile(string fileName)
@@ -606,10 +606,10 @@ namespace EvviZo
                     }
                 }
 
-                ouu = new DataTable();
+                ImportTable = new DataTable();
                 for (int col = 0; col <= lastCol; col++)
                 {
-                    ouu.Columns.Add(headers[col], Type.GetType((string)global::g.kk.aayp()));
+                    ImportTable.Columns.Add(headers[col], Type.GetType((string)global::g.kk.aayp()));
                 }
 
                 for (int i = 1; i <= lines.Count - 1; i++)
@@ -634,7 +634,7 @@ namespace EvviZo
                         values = Strings.Split(strLine, (string)global::g.kk.zae(), -1, CompareMethod.Binary);
                     }
 
-                    DataRow dataRow = ouu.Rows.Add(new object[0]);
+                    DataRow dataRow = ImportTable.Rows.Add(new object[0]);
                     // Short lines are padded with empty strings. Extra fields past lastCol are
                     // ignored.
                     for (int col = 0; col <= lastCol; col++)

@@ -31,20 +31,20 @@ namespace EvviZo
         {
             get
             {
-                return oto;
+                return PetAdoptCheckBox;
             }
 
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
                 EventHandler value2 = EE;
-                CheckBox witheventsField = oto;
+                CheckBox witheventsField = PetAdoptCheckBox;
                 if (witheventsField != null)
                 {
                     witheventsField.CheckedChanged -= value2;
                 }
-                oto = value;
-                witheventsField = oto;
+                PetAdoptCheckBox = value;
+                witheventsField = PetAdoptCheckBox;
                 if (witheventsField != null)
                 {
                     witheventsField.CheckedChanged += value2;
@@ -57,50 +57,50 @@ namespace EvviZo
             Activated += t3;
             Load += tJ;
             Shown += tV;
-            otq = DmType.Normal;
+            SelectedDmType = DmType.Normal;
             otr = 0;
             ots = "";
-            ott = null;
-            otu = null;
-            otv = null;
-            otw = null;
-            otx = null;
-            oty = null;
-            otz = null;
-            oua = null;
-            oub = null;
-            ouc = null;
-            oud = null;
-            oue = null;
-            ouf = null;
-            oug = null;
-            ouh = null;
-            oui = null;
+            DmTableNormal = null;
+            DmTableFilaria = null;
+            DmTableVaccine = null;
+            DmTableNomi = null;
+            DmTableKyoken = null;
+            DmTableKyokenIssueList = null;
+            DmTablePetKind = null;
+            DmTableUnpaid = null;
+            DmTableUser1 = null;
+            DmTableUser2 = null;
+            DmTableUser3 = null;
+            DmTableUser4 = null;
+            DmTableUser5 = null;
+            DmTableListCustNo = null;
+            DmTableListKana = null;
+            ActiveButton = null;
             ouj = null;
             oul = false;
             oun = (string)global::g.kk.ziz();
-            ouo = null;
-            oup = null;
-            ouq = null;
-            our = new DataTable();
+            CalendarForm = null;
+            CalendarResultBox = null;
+            CalendarTargetBox = null;
+            SearchList = new DataTable();
             ous = null;
-            ouu = new DataTable();
+            ImportTable = new DataTable();
             ouv = new DataTable();
-            ouw = "";
-            oux = "";
-            ouy = new List<string>();
-            ouz = new List<string>();
-            ova = new List<string>();
-            ovb = new List<string>();
+            EnteredDateText = "";
+            EnteredNyukaDateText = "";
+            FilariaMedicList = new List<string>();
+            Vac1MedicList = new List<string>();
+            Vac2MedicList = new List<string>();
+            NomiMedicList = new List<string>();
 
-            wyo();
+            InitializeFormAndHandlers();
             
         }
 
 
         private void tJ(object sender, EventArgs e)
         {
-            wyz();
+            ShowDmChoiceTab();
         }
 
         private void bp()
@@ -111,7 +111,7 @@ namespace EvviZo
         /// <summary>
         /// ラベルをリンクボタンに合わせて再配置する
         /// </summary>
-        private void a(Label lab, Button bt)
+        private void PlaceLabelOnButton(Label lab, Button bt)
         {
             lab.BackColor = Color.Transparent;
             lab.ForeColor = Color.Black;
@@ -127,25 +127,25 @@ namespace EvviZo
             }
         }
 
-        private void a(DmType dmType, Label labSetCatName)
+        private void ShowUserListName(DmType dmType, Label labSetCatName)
         {
             DataTable dt = new DataTable();
             switch (dmType)
             {
                 case DmType.User1:
-                    dt = oub;
+                    dt = DmTableUser1;
                     break;
                 case DmType.User2:
-                    dt = ouc;
+                    dt = DmTableUser2;
                     break;
                 case DmType.User3:
-                    dt = oud;
+                    dt = DmTableUser3;
                     break;
                 case DmType.User4:
-                    dt = oue;
+                    dt = DmTableUser4;
                     break;
                 case DmType.User5:
-                    dt = ouf;
+                    dt = DmTableUser5;
                     break;
                 default:
                     break;
@@ -176,7 +176,7 @@ namespace EvviZo
         }
         private void zR(object sender, EventArgs e)
         {
-            bn();
+            CloseCalendarOnHiding();
             FormHidingEventHandler formHidingEvent = oum;
             if (formHidingEvent != null)
             {
@@ -210,27 +210,27 @@ namespace EvviZo
             global::w.EtcFunction.DrawImgGradBtn((Button)sender, bmp, rect, ac.colorsHomeBtnNormal, ac.colorsHomeBtnOnMouse);
         }
 
-        private void bk()
+        private void LoadDmTables()
         {
             using (SqlDataAdapter sqlDataAdapter = new SqlDataAdapter("SELECT * FROM " + ac.TBL_DM + " ORDER BY DMNO, FLAG DESC", ac.ConnectionString1))
             {
                 DataTable dt = new DataTable();
                 sqlDataAdapter.Fill(dt);
-                ott = dt.Clone();
-                otu = dt.Clone();
-                otv = dt.Clone();
-                otw = dt.Clone();
-                otx = dt.Clone();
-                oty = dt.Clone();
-                otz = dt.Clone();
-                oua = dt.Clone();
-                oub = dt.Clone();
-                ouc = dt.Clone();
-                oud = dt.Clone();
-                oue = dt.Clone();
-                ouf = dt.Clone();
-                oug = dt.Clone();
-                ouh = dt.Clone();
+                DmTableNormal = dt.Clone();
+                DmTableFilaria = dt.Clone();
+                DmTableVaccine = dt.Clone();
+                DmTableNomi = dt.Clone();
+                DmTableKyoken = dt.Clone();
+                DmTableKyokenIssueList = dt.Clone();
+                DmTablePetKind = dt.Clone();
+                DmTableUnpaid = dt.Clone();
+                DmTableUser1 = dt.Clone();
+                DmTableUser2 = dt.Clone();
+                DmTableUser3 = dt.Clone();
+                DmTableUser4 = dt.Clone();
+                DmTableUser5 = dt.Clone();
+                DmTableListCustNo = dt.Clone();
+                DmTableListKana = dt.Clone();
                 int num = Enum.GetValues(typeof(DmType)).Length - 1;
                 int num2 = 0;
                 while (true)
@@ -248,49 +248,49 @@ namespace EvviZo
                             switch (num2)
                             {
                                 case 0:
-                                    ott.ImportRow(row);
+                                    DmTableNormal.ImportRow(row);
                                     break;
                                 case 1:
-                                    otu.ImportRow(row);
+                                    DmTableFilaria.ImportRow(row);
                                     break;
                                 case 2:
-                                    otv.ImportRow(row);
+                                    DmTableVaccine.ImportRow(row);
                                     break;
                                 case 3:
-                                    otw.ImportRow(row);
+                                    DmTableNomi.ImportRow(row);
                                     break;
                                 case 4:
-                                    otx.ImportRow(row);
+                                    DmTableKyoken.ImportRow(row);
                                     break;
                                 case 5:
-                                    oty.ImportRow(row);
+                                    DmTableKyokenIssueList.ImportRow(row);
                                     break;
                                 case 6:
-                                    otz.ImportRow(row);
+                                    DmTablePetKind.ImportRow(row);
                                     break;
                                 case 7:
-                                    oua.ImportRow(row);
+                                    DmTableUnpaid.ImportRow(row);
                                     break;
                                 case 8:
-                                    oub.ImportRow(row);
+                                    DmTableUser1.ImportRow(row);
                                     break;
                                 case 9:
-                                    ouc.ImportRow(row);
+                                    DmTableUser2.ImportRow(row);
                                     break;
                                 case 10:
-                                    oud.ImportRow(row);
+                                    DmTableUser3.ImportRow(row);
                                     break;
                                 case 11:
-                                    oue.ImportRow(row);
+                                    DmTableUser4.ImportRow(row);
                                     break;
                                 case 12:
-                                    ouf.ImportRow(row);
+                                    DmTableUser5.ImportRow(row);
                                     break;
                                 case 13:
-                                    oug.ImportRow(row);
+                                    DmTableListCustNo.ImportRow(row);
                                     break;
                                 case 14:
-                                    ouh.ImportRow(row);
+                                    DmTableListKana.ImportRow(row);
                                     break;
                             }
                             ++num3;
@@ -306,7 +306,7 @@ namespace EvviZo
         /// 相談履歴を新しい順に調べ、指定した文字と一致する項目のステップ番号を返す
         /// 見つからない場合は-1を返す
         /// </summary>
-        private int ovc(int custNo, string moji)
+        private int FindConsultStepNo(int custNo, string moji)
         {
             DataTable dt = new DataTable();
             string[] strQuery = new string[5]
@@ -363,31 +363,31 @@ namespace EvviZo
             }
             return result;
         }
-        private DataTable a(DmType dmType)
+        private DataTable GetDmTable(DmType dmType)
         {
             DataTable dt = new DataTable();
             switch (dmType)
             {
                 case DmType.Normal:
-                    dt = ott;
+                    dt = DmTableNormal;
                     break;
                 case DmType.Filaria:
-                    dt = otu;
+                    dt = DmTableFilaria;
                     break;
                 case DmType.Vaccine:
-                    dt = otv;
+                    dt = DmTableVaccine;
                     break;
                 case DmType.Nomi:
-                    dt = otw;
+                    dt = DmTableNomi;
                     break;
                 case DmType.Kyoken:
-                    dt = otx;
+                    dt = DmTableKyoken;
                     break;
                 case DmType.KyokenIssueList:
-                    dt = oty;
+                    dt = DmTableKyokenIssueList;
                     break;
                 case DmType.PetKind:
-                    dt = otz;
+                    dt = DmTablePetKind;
                     break;
             }
             DataTable importFromArrayList;
@@ -552,7 +552,7 @@ namespace EvviZo
         /// <summary>
         /// 制限項目を文字列に出力する。
         /// </summary>
-        private string xbm(DmType dmType)
+        private string GetLimitText(DmType dmType)
         {
             string text = "";
             switch (dmType)
@@ -561,22 +561,22 @@ namespace EvviZo
                     text = null;
                     break;
                 case DmType.Filaria:
-                    text = L();
+                    text = GetLimitText_Filaria();
                     break;
                 case DmType.Vaccine:
-                    text = Conversions.ToString(wyt());
+                    text = Conversions.ToString(GetLimitText_Vaccine());
                     break;
                 case DmType.Nomi:
-                    text = Conversions.ToString(wyp());
+                    text = Conversions.ToString(GetLimitText_Nomi());
                     break;
                 case DmType.Kyoken:
-                    text = Conversions.ToString(wza());
+                    text = Conversions.ToString(GetLimitText_Kyoken());
                     break;
                 case DmType.KyokenIssueList:
-                    text = Conversions.ToString(wyq());
+                    text = Conversions.ToString(GetLimitText_KyokenIssueList());
                     break;
                 case DmType.PetKind:
-                    text = Conversions.ToString(xac());
+                    text = Conversions.ToString(GetLimitText_PetKind());
                     break;
                 case DmType.Unpaid:
                     text = null;
@@ -592,10 +592,10 @@ namespace EvviZo
                 case DmType.User5:
                     break;
                 case DmType.ListCustNo:
-                    text = wyy();
+                    text = GetLimitText_ListCustNo();
                     break;
                 case DmType.ListKana:
-                    text = xax();
+                    text = GetLimitText_ListKana();
                     break;
             }
             return text;
@@ -603,7 +603,7 @@ namespace EvviZo
         /// <summary>
         /// 制限項目のSQLを作成して返す
         /// </summary>
-        private string xbl(DmType dmType)
+        private string GetLimitSql(DmType dmType)
         {
             string text = "";
             switch (dmType)
@@ -618,16 +618,16 @@ namespace EvviZo
                     text = null;
                     break;
                 case DmType.Nomi:
-                    text = U();
+                    text = GetLimitSql_Nomi();
                     break;
                 case DmType.Kyoken:
-                    text = o();
+                    text = GetLimitSql_Kyoken();
                     break;
                 case DmType.KyokenIssueList:
-                    text = p();
+                    text = GetLimitSql_KyokenIssueList();
                     break;
                 case DmType.PetKind:
-                    text = Z();
+                    text = GetLimitSql_PetKind();
                     break;
                 case DmType.Unpaid:
                     break;
@@ -642,15 +642,15 @@ namespace EvviZo
                 case DmType.User5:
                     break;
                 case DmType.ListCustNo:
-                    text = I();
+                    text = GetLimitSql_ListCustNo();
                     break;
                 case DmType.ListKana:
-                    text = wzy();
+                    text = GetLimitSql_ListKana();
                     break;
             }
             return text;
         }
-        private void a(TextBox txtFrom, TextBox txtTo)
+        private void SetOneMonthRange(TextBox txtFrom, TextBox txtTo)
         {
             string TextBoxDate1 = EtcFunction.x(txtFrom.Text);
             if (Operators.CompareString(TextBoxDate1, "", false) != 0)
@@ -666,17 +666,17 @@ namespace EvviZo
         }
         private void t6(object sender, EventArgs e)
         {
-            if (oui != null)
+            if (ActiveButton != null)
             {
-                oui.Image = null;
+                ActiveButton.Image = null;
             }
-            oui = (Button)sender;
-            oui.Image = ouk;
-            oui.Focus();
+            ActiveButton = (Button)sender;
+            ActiveButton.Image = ActiveButtonImage;
+            ActiveButton.Focus();
         }
-        private void a(TextBox txt, Form CalledForm)
+        private void ShowCalendar(TextBox txt, Form CalledForm)
         {
-            ouq = txt;
+            CalendarTargetBox = txt;
             Point pnt = txt.PointToScreen(new Point(-1, txt.Height - 2));
             DateTime dt;
             if (!Information.IsDate(txt.Text))
@@ -688,38 +688,38 @@ namespace EvviZo
                 dt = Conversions.ToDate(txt.Text);
             }
 
-            oup = new TextBox();
-            oup.Text = "";
-            ouo = new FormCalendar(pnt, ref oup, dt);
-            ouo.FormClosed += FormCalendarClosed;
-            ouo.Show(CalledForm);
+            CalendarResultBox = new TextBox();
+            CalendarResultBox.Text = "";
+            CalendarForm = new FormCalendar(pnt, ref CalendarResultBox, dt);
+            CalendarForm.FormClosed += FormCalendarClosed;
+            CalendarForm.Show(CalledForm);
         }
         private void FormCalendarClosed(object sender, FormClosedEventArgs e)
         {
-            if (Operators.CompareString(oup.Text, "", false) != 0)
+            if (Operators.CompareString(CalendarResultBox.Text, "", false) != 0)
             {
-                ouq.Text = oup.Text;
-                ouq.Enabled = true;
-                ouq.Focus();
+                CalendarTargetBox.Text = CalendarResultBox.Text;
+                CalendarTargetBox.Enabled = true;
+                CalendarTargetBox.Focus();
             }
-            ouo.Dispose();
-            oup.Dispose();
+            CalendarForm.Dispose();
+            CalendarResultBox.Dispose();
         }
 
         private void EX(object sender, EventArgs e)
         {
-            z(true);
+            CheckAllTargets(true);
         }
 
         private void EN(object sender, EventArgs e)
         {
-            z(false);
+            CheckAllTargets(false);
         }
 
         private void ED(object sender, EventArgs e)
         {
         }
-        private void a(string str期日, string strDate, Label labItem)
+        private void ShowOverdueLabel(string str期日, string strDate, Label labItem)
         {
             if (DateTime.TryParse(str期日, out DateTime tmpd1) & (DateTime.TryParse(strDate, out DateTime tmpd2)))
             {

@@ -60,7 +60,7 @@ namespace EvviZo
 			// ページの移動
 			_btn_back_from_saerchsetting.Click += (s, e) => _c1tab_main.SelectedIndex = 0;
 			_btn_go_serachlist.Click += btn_go_serachlist_Click;
-			_btn_back_from_searchlist.Click += (s, e) => _c1tab_main.SelectedIndex = otq <= DmType.Unpaid || otq == DmType.ListCustNo || otq == DmType.ListKana ? 1 : 0;
+			_btn_back_from_searchlist.Click += (s, e) => _c1tab_main.SelectedIndex = SelectedDmType <= DmType.Unpaid || SelectedDmType == DmType.ListCustNo || SelectedDmType == DmType.ListKana ? 1 : 0;
 			_btn_go_printsetting.Click += (s, e) => _c1tab_main.SelectedIndex = 3;
 			_btn_back_from_printsetting.Click += (s, e) => _c1tab_main.SelectedIndex = 2;
 			_btn_print_file_db.Click += btn_print_file_db_Click;
@@ -112,10 +112,10 @@ namespace EvviZo
 			JoinCalendar(_btn_petkind_birthrange_begindate, _tbx_petkind_birthrange_begindate);
 			JoinCalendar(_btn_petkind_birthrange_enddate, _tbx_petkind_birthrange_enddate);
 			JoinCalendar(_btn_list_lastvisit_begindate, _tbx_list_lastvisit_begindate);
-			_btn_fila_endmonth.Click += (s, e) => a(_tbx_fila_begindate, _tbx_fila_enddate);
-			_btn_vac_endmonth.Click += (s, e) => a(_tbx_vac_begindate, _tbx_vac_enddate);
-			_btn_nomi_endmonth.Click += (s, e) => a(_tbx_nomi_begindate, _tbx_nomi_enddate);
-			_btn_petkind_user_endmonth.Click += (s, e) => a(_tbx_petkind_userdef_begindate, _tbx_petkind_userdef_enddate);
+			_btn_fila_endmonth.Click += (s, e) => SetOneMonthRange(_tbx_fila_begindate, _tbx_fila_enddate);
+			_btn_vac_endmonth.Click += (s, e) => SetOneMonthRange(_tbx_vac_begindate, _tbx_vac_enddate);
+			_btn_nomi_endmonth.Click += (s, e) => SetOneMonthRange(_tbx_nomi_begindate, _tbx_nomi_enddate);
+			_btn_petkind_user_endmonth.Click += (s, e) => SetOneMonthRange(_tbx_petkind_userdef_begindate, _tbx_petkind_userdef_enddate);
 			JoinMonth(_btn_fila_thismonth, _btn_fila_nextmonth, _tbx_fila_begindate, _tbx_fila_enddate);
 			JoinMonth(_btn_vac_thismonth, _btn_vac_nextmonth, _tbx_vac_begindate, _tbx_vac_enddate);
 			JoinMonth(_btn_nomi_thismonth, _btn_nomi_nextmonth, _tbx_nomi_begindate, _tbx_nomi_enddate);
@@ -153,8 +153,8 @@ namespace EvviZo
 			JoinEnable(_rbtn_nomi_medic_select, _btn_nomi_medic_edit);
 
 			// 薬品・ワクチンの選択
-			_btn_fila_medic_edit.Click += (s, e) => EditMedicList(DmType.Filaria, _btn_fila_medic_edit, ouy, _lbl_fila_medic);
-			_btn_nomi_medic_edit.Click += (s, e) => EditMedicList(DmType.Nomi, _btn_nomi_medic_edit, ovb, _lbl_nomi_medic);
+			_btn_fila_medic_edit.Click += (s, e) => EditMedicList(DmType.Filaria, _btn_fila_medic_edit, FilariaMedicList, _lbl_fila_medic);
+			_btn_nomi_medic_edit.Click += (s, e) => EditMedicList(DmType.Nomi, _btn_nomi_medic_edit, NomiMedicList, _lbl_nomi_medic);
 			_btn_vac_medic_edit.Click += btn_vac_medic_edit_Click;
 
 			// 動物の状態: 全て checks every state; the states keep 全て in step (EE).
@@ -191,7 +191,7 @@ namespace EvviZo
 
 		private void JoinCalendar(Button button, TextBox box)
 		{
-			button.Click += (s, e) => a(box, this);
+			button.Click += (s, e) => ShowCalendar(box, this);
 		}
 
 		private void JoinMonth(Button thisMonth, Button nextMonth, TextBox begin, TextBox end)
@@ -211,7 +211,7 @@ namespace EvviZo
 		}
 
 		// tJ (Load): the screen opens on the choice of DM.
-		private void wyz()
+		private void ShowDmChoiceTab()
 		{
 			_c1tab_main.SelectedIndex = 0;
 		}
@@ -220,13 +220,13 @@ namespace EvviZo
 		// registered as DM 1-5 shown on their buttons, pick-up and registration choices.
 		private void t3(object sender, EventArgs e)
 		{
-			bk();
+			LoadDmTables();
 			Label[][] names = { new[] { _lbl_dm_user1, _lbl_dm_user2, _lbl_dm_user3, _lbl_dm_user4, _lbl_dm_user5 }, new[] { _lbl_pickup_user1, _lbl_pickup_user2, _lbl_pickup_user3, _lbl_pickup_user4, _lbl_pickup_user5 }, new[] { _lbl_regist_user1, _lbl_regist_user2, _lbl_regist_user3, _lbl_regist_user4, _lbl_regist_user5 } };
 			foreach (Label[] labels in names)
 			{
 				for (int i = 0; i < labels.Length; i++)
 				{
-					a(DmType.User1 + i, labels[i]);
+					ShowUserListName(DmType.User1 + i, labels[i]);
 				}
 			}
 		}
@@ -239,17 +239,17 @@ namespace EvviZo
 
 		// zR (before FormHiding is raised): a calendar still open closes, and the screen is back on the
 		// choice of DM when it opens again.
-		private void bn()
+		private void CloseCalendarOnHiding()
 		{
-			if (ouo != null && !ouo.IsDisposed)
+			if (CalendarForm != null && !CalendarForm.IsDisposed)
 			{
-				ouo.Close();
+				CalendarForm.Close();
 			}
 			_c1tab_main.SelectedIndex = 0;
 		}
 
 		// EX, EN: every target on the list sent, or none.
-		private void z(bool p0)
+		private void CheckAllTargets(bool p0)
 		{
 			for (int row = _c1fg_searchlist.Rows.Fixed; row < _c1fg_searchlist.Rows.Count; row++)
 			{
@@ -274,7 +274,7 @@ namespace EvviZo
 		// A new search: the conditions of the DM chosen.
 		private void ShowSearchSetting(DmType type, string title)
 		{
-			otq = type;
+			SelectedDmType = type;
 			_lbl_dm_title.Text = title;
 			if (type >= DmType.Filaria && type <= DmType.PetKind)
 			{
@@ -291,18 +291,18 @@ namespace EvviZo
 		// registered as DM 1-5.
 		private void ShowSearched(DmType type, string title)
 		{
-			otq = type;
+			SelectedDmType = type;
 			_lbl_dm_title.Text = title;
-			bk();
-			ShowList(type <= DmType.PetKind ? a(type) : new[] { ott, otu, otv, otw, otx, oty, otz, oua, oub, ouc, oud, oue, ouf, oug, ouh }[(int)type]);
+			LoadDmTables();
+			ShowList(type <= DmType.PetKind ? GetDmTable(type) : new[] { DmTableNormal, DmTableFilaria, DmTableVaccine, DmTableNomi, DmTableKyoken, DmTableKyokenIssueList, DmTablePetKind, DmTableUnpaid, DmTableUser1, DmTableUser2, DmTableUser3, DmTableUser4, DmTableUser5, DmTableListCustNo, DmTableListKana }[(int)type]);
 		}
 
-		// 検索: the customers of the DM under the conditions set (xbl, the restriction of its type), listed.
+		// 検索: the customers of the DM under the conditions set (GetLimitSql, the restriction of its type), listed.
 		private void btn_go_serachlist_Click(object sender, EventArgs e)
 		{
 			DataTable targets = new DataTable();
 			string sql = "SELECT * FROM " + ac.TBL_CUSTDATA;
-			string restriction = xbl(otq);
+			string restriction = GetLimitSql(SelectedDmType);
 			using (SqlDataAdapter adapter = new SqlDataAdapter(string.IsNullOrEmpty(restriction) ? sql : sql + " WHERE " + restriction, ac.ConnectionString1))
 			{
 				adapter.Fill(targets);
@@ -313,11 +313,11 @@ namespace EvviZo
 		// ピックアップ: the saved lists checked, as one list (each customer once when 重複なし).
 		private void btn_pickup_Click(object sender, EventArgs e)
 		{
-			otq = DmType.PickUp;
-			bk();
+			SelectedDmType = DmType.PickUp;
+			LoadDmTables();
 			List<DataTable> lists = new List<DataTable>();
 			CheckBox[] picks = { _cbx_pickup_normal, _cbx_pickup_fila, _cbx_pickup_vac, _cbx_pickup_nomi, _cbx_pickup_kyoken, _cbx_pickup_petkind, _cbx_pickup_user1, _cbx_pickup_user2, _cbx_pickup_user3, _cbx_pickup_user4, _cbx_pickup_user5 };
-			DataTable[] saved = { a(DmType.Normal), a(DmType.Filaria), a(DmType.Vaccine), a(DmType.Nomi), a(DmType.Kyoken), a(DmType.PetKind), oub, ouc, oud, oue, ouf };
+			DataTable[] saved = { GetDmTable(DmType.Normal), GetDmTable(DmType.Filaria), GetDmTable(DmType.Vaccine), GetDmTable(DmType.Nomi), GetDmTable(DmType.Kyoken), GetDmTable(DmType.PetKind), DmTableUser1, DmTableUser2, DmTableUser3, DmTableUser4, DmTableUser5 };
 			for (int i = 0; i < picks.Length; i++)
 			{
 				if (picks[i].Checked)
@@ -337,13 +337,13 @@ namespace EvviZo
 		// ファイル取込: the rows of the file loaded, with the columns chosen for the list.
 		private void btn_fileimport_Click(object sender, EventArgs e)
 		{
-			otq = DmType.FileImport;
+			SelectedDmType = DmType.FileImport;
 			DataTable imported = new DataTable();
 			for (int row = _c1fg_fileimport_dest.Rows.Fixed; row < _c1fg_fileimport_dest.Rows.Count; row++)
 			{
 				imported.Columns.Add(Convert.ToString(_c1fg_fileimport_dest[row, 0]));
 			}
-			foreach (DataRow source in ouu.Rows)
+			foreach (DataRow source in ImportTable.Rows)
 			{
 				DataRow target = imported.NewRow();
 				foreach (DataColumn column in imported.Columns)
@@ -373,7 +373,7 @@ namespace EvviZo
 			}
 			_c1fg_fileimport_header.Rows.Count = _c1fg_fileimport_header.Rows.Fixed;
 			_c1fg_fileimport_dest.Rows.Count = _c1fg_fileimport_dest.Rows.Fixed;
-			foreach (DataColumn column in ouu.Columns)
+			foreach (DataColumn column in ImportTable.Columns)
 			{
 				_c1fg_fileimport_header.AddItem(column.ColumnName);
 			}
@@ -428,7 +428,7 @@ namespace EvviZo
 					row["FLAG"] = true;
 				}
 			}
-			our = list;
+			SearchList = list;
 			_c1fg_searchlist.Cols.Count = _c1fg_searchlist.Cols.Fixed + list.Columns.Count;
 			_c1fg_searchlist.Rows.Count = _c1fg_searchlist.Rows.Fixed + list.Rows.Count;
 			for (int col = 0; col < list.Columns.Count; col++)
@@ -452,10 +452,10 @@ namespace EvviZo
 				if (!Convert.ToBoolean(_c1fg_searchlist[row, "FLAG"]))
 				{
 					_c1fg_searchlist.Rows.Remove(row);
-					our.Rows.RemoveAt(row - _c1fg_searchlist.Rows.Fixed);
+					SearchList.Rows.RemoveAt(row - _c1fg_searchlist.Rows.Fixed);
 				}
 			}
-			_lbl_dm_searchcount.Text = our.Rows.Count.ToString();
+			_lbl_dm_searchcount.Text = SearchList.Rows.Count.ToString();
 		}
 
 		// 薬品の選択 (フィラリア・ノミ): the medicines chosen in the list, shown beside the button.
@@ -473,17 +473,17 @@ namespace EvviZo
 		// ワクチンの選択: the vaccines of the first and second kind chosen, shown together (ShowSelectedKinds).
 		private void btn_vac_medic_edit_Click(object sender, EventArgs e)
 		{
-			DialogDmVacMedicList dialog = new DialogDmVacMedicList(_btn_vac_medic_edit.PointToScreen(new Point(0, _btn_vac_medic_edit.Height)), _rbtn_vac_vac2.Checked ? 2 : 1, ouz, ova);
+			DialogDmVacMedicList dialog = new DialogDmVacMedicList(_btn_vac_medic_edit.PointToScreen(new Point(0, _btn_vac_medic_edit.Height)), _rbtn_vac_vac2.Checked ? 2 : 1, Vac1MedicList, Vac2MedicList);
 			if (dialog.ShowDialog(this) == DialogResult.OK)
 			{
-				ouz = dialog.vac1ChkList ?? new List<string>();
-				ova = dialog.vac2ChkList ?? new List<string>();
+				Vac1MedicList = dialog.vac1ChkList ?? new List<string>();
+				Vac2MedicList = dialog.vac2ChkList ?? new List<string>();
 				ShowSelectedKinds(sender, e);
 			}
 		}
 
 		// ShowSelectedKinds: the label of the vaccines chosen.
-		private Control vnn
+		private Control VacMedicLabel
 		{
 			get { return _lbl_vac_medic; }
 		}
@@ -513,7 +513,7 @@ namespace EvviZo
 			{
 				RadioButton[] users = { _rbtn_regist_user1, _rbtn_regist_user2, _rbtn_regist_user3, _rbtn_regist_user4, _rbtn_regist_user5 };
 				int user = Array.FindIndex(users, option => option.Checked);
-				RegistList(user < 0 ? otq : DmType.User1 + user);
+				RegistList(user < 0 ? SelectedDmType : DmType.User1 + user);
 			}
 			else if (_rbtn_printsetting_postcard.Checked)
 			{
@@ -522,7 +522,7 @@ namespace EvviZo
 			else
 			{
 				DialogPrintSettingDm.PrintType printType = _rbtn_printsetting_list.Checked ? DialogPrintSettingDm.PrintType.DmList : _rbtn_printsetting_tackseal.Checked ? DialogPrintSettingDm.PrintType.Tackseal : DialogPrintSettingDm.PrintType.Dm;
-				new DialogPrintSettingDm(printType, otq, null, _rbtn_printsetting_tackseal.Checked).ShowDialog(this);
+				new DialogPrintSettingDm(printType, SelectedDmType, null, _rbtn_printsetting_tackseal.Checked).ShowDialog(this);
 			}
 		}
 
@@ -543,14 +543,14 @@ namespace EvviZo
 			List<string[]> lines = new List<string[]>();
 			if (_cbx_is_disp_titleline.Checked)
 			{
-				string[] names = new string[our.Columns.Count];
+				string[] names = new string[SearchList.Columns.Count];
 				for (int i = 0; i < names.Length; i++)
 				{
-					names[i] = our.Columns[i].ColumnName;
+					names[i] = SearchList.Columns[i].ColumnName;
 				}
 				lines.Add(names);
 			}
-			foreach (DataRow row in our.Rows)
+			foreach (DataRow row in SearchList.Rows)
 			{
 				lines.Add(Array.ConvertAll(row.ItemArray, value => Convert.ToString(value)));
 			}
@@ -584,10 +584,10 @@ namespace EvviZo
 				{
 					row.Delete();
 				}
-				foreach (DataRow row in our.Rows)
+				foreach (DataRow row in SearchList.Rows)
 				{
 					DataRow copy = saved.NewRow();
-					foreach (DataColumn column in our.Columns)
+					foreach (DataColumn column in SearchList.Columns)
 					{
 						if (saved.Columns.Contains(column.ColumnName))
 						{
@@ -604,7 +604,7 @@ namespace EvviZo
 				}
 				adapter.Update(saved);
 			}
-			bk();
+			LoadDmTables();
 		}
 	}
 }

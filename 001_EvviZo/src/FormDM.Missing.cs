@@ -11,157 +11,157 @@ namespace EvviZo
 
 		// FormDM: the constructor's designer call, made (in the VB order) after the fields have their
 		// starting values; the home button is joined to its handler zV here, as the designer's wrapper would.
-		private void wyo()
+		private void InitializeFormAndHandlers()
 		{
 			InitializeComponent();
 			_btn_home.Click += zV;
 			JoinHandlers();
 		}
 
-		// xbm (the query of one DM type)
-		private string L()
+		// GetLimitText (the query of one DM type)
+		private string GetLimitText_Filaria()
 		{
-			throw new NotSupportedException("FormDM.L");
+			throw new NotSupportedException("FormDM.GetLimitText_Filaria");
 		}
 
-		// xbm (the query of one DM type)
-		private string wyy()
+		// GetLimitText (the query of one DM type)
+		private string GetLimitText_ListCustNo()
 		{
-			throw new NotSupportedException("FormDM.wyy");
+			throw new NotSupportedException("FormDM.GetLimitText_ListCustNo");
 		}
 
-		// xbm (the query of one DM type)
-		private string xax()
+		// GetLimitText (the query of one DM type)
+		private string GetLimitText_ListKana()
 		{
-			throw new NotSupportedException("FormDM.xax");
+			throw new NotSupportedException("FormDM.GetLimitText_ListKana");
 		}
 
-		// xbl (the query of one DM type)
-		private string U()
+		// GetLimitSql (the query of one DM type)
+		private string GetLimitSql_Nomi()
 		{
-			throw new NotSupportedException("FormDM.U");
+			throw new NotSupportedException("FormDM.GetLimitSql_Nomi");
 		}
 
-		// xbl (the query of one DM type)
-		private string o()
+		// GetLimitSql (the query of one DM type)
+		private string GetLimitSql_Kyoken()
 		{
-			throw new NotSupportedException("FormDM.o");
+			throw new NotSupportedException("FormDM.GetLimitSql_Kyoken");
 		}
 
-		// xbl (the query of one DM type)
-		private string p()
+		// GetLimitSql (the query of one DM type)
+		private string GetLimitSql_KyokenIssueList()
 		{
-			throw new NotSupportedException("FormDM.p");
+			throw new NotSupportedException("FormDM.GetLimitSql_KyokenIssueList");
 		}
 
-		// xbl (the query of one DM type)
-		private string Z()
+		// GetLimitSql (the query of one DM type)
+		private string GetLimitSql_PetKind()
 		{
-			throw new NotSupportedException("FormDM.Z");
+			throw new NotSupportedException("FormDM.GetLimitSql_PetKind");
 		}
 
-		// xbl (the query of one DM type)
-		private string I()
+		// GetLimitSql (the query of one DM type)
+		private string GetLimitSql_ListCustNo()
 		{
-			throw new NotSupportedException("FormDM.I");
+			throw new NotSupportedException("FormDM.GetLimitSql_ListCustNo");
 		}
 
-		// xbl (the query of one DM type)
-		private string wzy()
+		// GetLimitSql (the query of one DM type)
+		private string GetLimitSql_ListKana()
 		{
-			throw new NotSupportedException("FormDM.wzy");
+			throw new NotSupportedException("FormDM.GetLimitSql_ListKana");
 		}
 
-		// xbm (the query of one DM type)
-		private object wyt()
+		// GetLimitText (the query of one DM type)
+		private object GetLimitText_Vaccine()
 		{
-			throw new NotSupportedException("FormDM.wyt");
+			throw new NotSupportedException("FormDM.GetLimitText_Vaccine");
 		}
 
-		// xbm (the query of one DM type)
-		private object wyp()
+		// GetLimitText (the query of one DM type)
+		private object GetLimitText_Nomi()
 		{
-			throw new NotSupportedException("FormDM.wyp");
+			throw new NotSupportedException("FormDM.GetLimitText_Nomi");
 		}
 
-		// xbm (the query of one DM type)
-		private object wza()
+		// GetLimitText (the query of one DM type)
+		private object GetLimitText_Kyoken()
 		{
-			throw new NotSupportedException("FormDM.wza");
+			throw new NotSupportedException("FormDM.GetLimitText_Kyoken");
 		}
 
-		// xbm (the query of one DM type)
-		private object wyq()
+		// GetLimitText (the query of one DM type)
+		private object GetLimitText_KyokenIssueList()
 		{
-			throw new NotSupportedException("FormDM.wyq");
+			throw new NotSupportedException("FormDM.GetLimitText_KyokenIssueList");
 		}
 
-		// xbm (the query of one DM type)
-		private object xac()
+		// GetLimitText (the query of one DM type)
+		private object GetLimitText_PetKind()
 		{
-			throw new NotSupportedException("FormDM.xac");
+			throw new NotSupportedException("FormDM.GetLimitText_PetKind");
 		}
 
 		// SetupByDmType has no caller in any piece, and no piece shows what its part for each DM type
 		// sets up; they stay placeholders, on no user's path.
 		// SetupByDmType: one DM type
-		private void xam()
+		private void SetupByDmType_Normal()
 		{
-			throw new NotSupportedException("FormDM.xam");
+			throw new NotSupportedException("FormDM.SetupByDmType_Normal");
 		}
 
 		// SetupByDmType: one DM type
-		private void xah()
+		private void SetupByDmType_Filaria()
 		{
-			throw new NotSupportedException("FormDM.xah");
+			throw new NotSupportedException("FormDM.SetupByDmType_Filaria");
 		}
 
 		// SetupByDmType: one DM type
-		private void xai()
+		private void SetupByDmType_Vaccine()
 		{
-			throw new NotSupportedException("FormDM.xai");
+			throw new NotSupportedException("FormDM.SetupByDmType_Vaccine");
 		}
 
 		// SetupByDmType: one DM type
-		private void xaj()
+		private void SetupByDmType_Nomi()
 		{
-			throw new NotSupportedException("FormDM.xaj");
+			throw new NotSupportedException("FormDM.SetupByDmType_Nomi");
 		}
 
 		// SetupByDmType: one DM type
-		private void xak()
+		private void SetupByDmType_Kyoken()
 		{
-			throw new NotSupportedException("FormDM.xak");
+			throw new NotSupportedException("FormDM.SetupByDmType_Kyoken");
 		}
 
 		// SetupByDmType: one DM type
-		private void xal()
+		private void SetupByDmType_PetKind()
 		{
-			throw new NotSupportedException("FormDM.xal");
+			throw new NotSupportedException("FormDM.SetupByDmType_PetKind");
 		}
 
 		// SetupByDmType: one DM type
-		private void xap()
+		private void SetupByDmType_Unpaid()
 		{
-			throw new NotSupportedException("FormDM.xap");
+			throw new NotSupportedException("FormDM.SetupByDmType_Unpaid");
 		}
 
 		// SetupByDmType: one DM type
-		private void xas()
+		private void SetupByDmType_User()
 		{
-			throw new NotSupportedException("FormDM.xas");
+			throw new NotSupportedException("FormDM.SetupByDmType_User");
 		}
 
 		// SetupByDmType: one DM type
-		private void xaq()
+		private void SetupByDmType_ListCustNo()
 		{
-			throw new NotSupportedException("FormDM.xaq");
+			throw new NotSupportedException("FormDM.SetupByDmType_ListCustNo");
 		}
 
 		// SetupByDmType: one DM type
-		private void xar()
+		private void SetupByDmType_ListKana()
 		{
-			throw new NotSupportedException("FormDM.xar");
+			throw new NotSupportedException("FormDM.SetupByDmType_ListKana");
 		}
 
 		// The writers of each DM type's text and detail (WriteDmText, WriteDmDetail): no piece shows what they write or where
@@ -174,9 +174,9 @@ namespace EvviZo
 		}
 
 		// WriteDmText (Filaria)
-		private void xbn(string text, DataTable table)
+		private void WriteDmText_Filaria(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.xbn");
+			throw new NotSupportedException("FormDM.WriteDmText_Filaria");
 		}
 
 		// WriteDmText (Vaccine; the piece names it w, which the namespace w hides)
@@ -186,9 +186,9 @@ namespace EvviZo
 		}
 
 		// WriteDmText (Nomi)
-		private void ovc(string text, DataTable table)
+		private void WriteDmText_Nomi(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.ovc");
+			throw new NotSupportedException("FormDM.WriteDmText_Nomi");
 		}
 
 		// WriteDmText (Kyoken; the piece names it x)
@@ -204,27 +204,27 @@ namespace EvviZo
 		}
 
 		// WriteDmText (Unpaid)
-		private void F(string text, DataTable table)
+		private void WriteDmText_Unpaid(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.F");
+			throw new NotSupportedException("FormDM.WriteDmText_Unpaid");
 		}
 
 		// WriteDmText (User1-5)
-		private void __n7902699be42c8a8e46fbbb45(string text, DataTable table)
+		private void WriteDmText_User(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.__n7902699be42c8a8e46fbbb45");
+			throw new NotSupportedException("FormDM.WriteDmText_User");
 		}
 
 		// WriteDmText (ListCustNo)
-		private void b(string text, DataTable table)
+		private void WriteDmText_ListCustNo(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.b");
+			throw new NotSupportedException("FormDM.WriteDmText_ListCustNo");
 		}
 
 		// WriteDmText (ListKana)
-		private void Q(string text, DataTable table)
+		private void WriteDmText_ListKana(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.Q");
+			throw new NotSupportedException("FormDM.WriteDmText_ListKana");
 		}
 
 		// WriteDmText (PickUp; the piece names it W)
@@ -234,9 +234,9 @@ namespace EvviZo
 		}
 
 		// WriteDmDetail
-		private void r(string text, DataTable table)
+		private void WriteDmDetail_Normal(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.r");
+			throw new NotSupportedException("FormDM.WriteDmDetail_Normal");
 		}
 
 		// WriteDmDetail (the piece names it e)
@@ -246,9 +246,9 @@ namespace EvviZo
 		}
 
 		// WriteDmDetail
-		private void __n2c624232cdd221771294dfbb(string text, DataTable table)
+		private void WriteDmDetail_Vaccine(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.__n2c624232cdd221771294dfbb");
+			throw new NotSupportedException("FormDM.WriteDmDetail_Vaccine");
 		}
 
 		// WriteDmDetail (the piece names it v)
@@ -258,45 +258,45 @@ namespace EvviZo
 		}
 
 		// WriteDmDetail
-		private void G(string text, DataTable table)
+		private void WriteDmDetail_Kyoken(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.G");
+			throw new NotSupportedException("FormDM.WriteDmDetail_Kyoken");
 		}
 
 		// WriteDmDetail
-		private void H(string text, DataTable table)
+		private void WriteDmDetail_PetKind(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.H");
+			throw new NotSupportedException("FormDM.WriteDmDetail_PetKind");
 		}
 
 		// WriteDmDetail
-		private void z(string text, DataTable table)
+		private void WriteDmDetail_Unpaid(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.z");
+			throw new NotSupportedException("FormDM.WriteDmDetail_Unpaid");
 		}
 
 		// WriteDmDetail
-		private void q(string text, DataTable table)
+		private void WriteDmDetail_User(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.q");
+			throw new NotSupportedException("FormDM.WriteDmDetail_User");
 		}
 
 		// WriteDmDetail
-		private void K(string text, DataTable table)
+		private void WriteDmDetail_ListCustNo(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.K");
+			throw new NotSupportedException("FormDM.WriteDmDetail_ListCustNo");
 		}
 
 		// WriteDmDetail
-		private void s(string text, DataTable table)
+		private void WriteDmDetail_ListKana(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.s");
+			throw new NotSupportedException("FormDM.WriteDmDetail_ListKana");
 		}
 
 		// WriteDmDetail
-		private void d(string text, DataTable table)
+		private void WriteDmDetail_PickUp(string text, DataTable table)
 		{
-			throw new NotSupportedException("FormDM.d");
+			throw new NotSupportedException("FormDM.WriteDmDetail_PickUp");
 		}
 
 		// DialogPrintSettingDm.btn_print_Click (the dialog's print button): the DM's report under its title, one page a target: the
@@ -308,7 +308,7 @@ namespace EvviZo
 			Cursor = Cursors.WaitCursor;
 			C1.C1Report.C1Report report = new C1.C1Report.C1Report();
 			report.ReportName = GetReportTitle();
-			DataTable targets = our.Copy();
+			DataTable targets = SearchList.Copy();
 			string text = _cbx_printsetting_is_comment.Checked ? _tbx_printsetting_comment.Text : "";
 			WriteDmText(text, targets);
 			WriteDmDetail(text, targets);

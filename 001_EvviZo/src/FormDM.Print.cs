@@ -101,31 +101,31 @@ namespace EvviZo
         }
         private void SetupByDmType()
         {
-            switch (otq)
+            switch (SelectedDmType)
             {
                 case DmType.Normal:
                     {
-                        this.xam();
+                        this.SetupByDmType_Normal();
                         break;
                     }
                 case DmType.Filaria:
                     {
-                        this.xah();
+                        this.SetupByDmType_Filaria();
                         break;
                     }
                 case DmType.Vaccine:
                     {
-                        this.xai();
+                        this.SetupByDmType_Vaccine();
                         break;
                     }
                 case DmType.Nomi:
                     {
-                        this.xaj();
+                        this.SetupByDmType_Nomi();
                         break;
                     }
                 case DmType.Kyoken:
                     {
-                        this.xak();
+                        this.SetupByDmType_Kyoken();
                         break;
                     }
                 case DmType.KyokenIssueList:
@@ -135,12 +135,12 @@ namespace EvviZo
                 // Do nothing
                 case DmType.PetKind:
                     {
-                        this.xal();
+                        this.SetupByDmType_PetKind();
                         break;
                     }
                 case DmType.Unpaid:
                     {
-                        this.xap();
+                        this.SetupByDmType_Unpaid();
                         break;
                     }
                 case DmType.User1:
@@ -151,17 +151,17 @@ namespace EvviZo
                 case DmType.FileImport:
                 case DmType.PickUp:
                     {
-                        this.xas();
+                        this.SetupByDmType_User();
                         break;
                     }
                 case DmType.ListCustNo:
                     {
-                        this.xaq();
+                        this.SetupByDmType_ListCustNo();
                         break;
                     }
                 case DmType.ListKana:
                     {
-                        this.xar();
+                        this.SetupByDmType_ListKana();
                         break;
                     }
             }
@@ -305,7 +305,7 @@ namespace EvviZo
             string heading = "";
             // 返却文字列
             {
-                switch (otq)
+                switch (SelectedDmType)
                 {
                     case DmType.Normal:
                     case DmType.Unpaid:
@@ -319,7 +319,7 @@ namespace EvviZo
                         }
                     case DmType.Filaria:
                         {
-                            object kind = our.Rows[0][(string)kk.aisz()];
+                            object kind = SearchList.Rows[0][(string)kk.aisz()];
                             // 犬フィラリア(.Equalsでは「Object型は許可されていない」エラー)
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aitr(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aits(), false)))
                             {
@@ -329,7 +329,7 @@ namespace EvviZo
                             }
                             else
                             {
-                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(our.Rows[0][(string)kk.aekc()]);
+                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(SearchList.Rows[0][(string)kk.aekc()]);
                                 heading = (string)((content.Contains((string)kk.aitm())) ? kk.aiwl() : kk.xua());
                             }
                             break;
@@ -337,14 +337,14 @@ namespace EvviZo
                     case DmType.Vaccine:
                         {
                             // ワクチン
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
                             {
                                 heading = (string)kk.aiwk();
                                 // かしら
                             }
                             else
                             {
-                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(our.Rows[0][(string)kk.aekc()]);
+                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(SearchList.Rows[0][(string)kk.aekc()]);
                                 heading = (string)((content.Contains((string)kk.aitm())) ? kk.aiwl() : kk.xua());
                             }
                             break;
@@ -352,14 +352,14 @@ namespace EvviZo
                     case DmType.Nomi:
                         {
                             // ノミ
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
                             {
                                 heading = (string)kk.aiwk();
                                 // かしら
                             }
                             else
                             {
-                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(our.Rows[0][(string)kk.aekc()]);
+                                string content = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(SearchList.Rows[0][(string)kk.aekc()]);
                                 heading = (string)((content.Contains((string)kk.aitm())) ? kk.aiwl() : kk.xua());
                             }
                             break;
@@ -368,7 +368,7 @@ namespace EvviZo
                     case DmType.KyokenIssueList:
                         {
                             //狂犬
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
                             {
                                 heading = (string)kk.aiwm();
                                 // 健康
@@ -384,7 +384,7 @@ namespace EvviZo
                         {
                             //混合
                             string[] kinds = ClinicSettings.c();
-                            object kind = our.Rows[0][(string)kk.aisz()];
+                            object kind = SearchList.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
                             {
                                 heading = (string)kk.aiwn();
@@ -430,7 +430,7 @@ namespace EvviZo
                 C1.C1Report.Section section = report.Sections[C1.C1Report.SectionTypeEnum.Detail];
                 section.Fields[(string)kk.aivw()].Calculated = true;
                 text = text.Replace((string)kk.aiwd(), (string)kk.aiwe());
-                switch (otq)
+                switch (SelectedDmType)
                 {
                     case DmType.Normal:
                     case DmType.Unpaid:
@@ -442,7 +442,7 @@ namespace EvviZo
                         }
                     case DmType.Filaria:
                         {
-                            object kind = our.Rows[0][(string)kk.aisz()];
+                            object kind = SearchList.Rows[0][(string)kk.aisz()];
                             // 犬フィラリア(.Equalsでは「Object型は許可されていない」エラー)
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aitr(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aits(), false)))
                             {
@@ -459,7 +459,7 @@ namespace EvviZo
                     case DmType.Vaccine:
                         {
                             // ワクチン
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
                             {
                                 text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
                                 // あき
@@ -473,7 +473,7 @@ namespace EvviZo
                     case DmType.Nomi:
                         {
                             // ノミ
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
                             {
                                 text = text.Replace((string)kk.aiwf(), (string)kk.aiwg());
                                 // あき
@@ -488,7 +488,7 @@ namespace EvviZo
                     case DmType.KyokenIssueList:
                         {
                             //狂犬
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
                             {
                                 text = text.Replace((string)kk.aiwf(), (string)kk.aiwi());
                                 // お待たせしています
@@ -504,7 +504,7 @@ namespace EvviZo
                         {
                             //混合
                             string[] kinds = ClinicSettings.x();
-                            object kind = our.Rows[0][(string)kk.aisz()];
+                            object kind = SearchList.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
                             {
                                 text = text.Replace((string)kk.aiwf(), (string)kk.aiwj());
@@ -548,7 +548,7 @@ namespace EvviZo
             string heading = "";
             // 返却文字列
             {
-                switch (otq)
+                switch (SelectedDmType)
                 {
                     case DmType.Normal:
                     case DmType.Unpaid:
@@ -563,7 +563,7 @@ namespace EvviZo
                     case DmType.Filaria:
                         {
                             // 犬フィラリア
-                            object kind = our.Rows[0][(string)kk.aisz()];
+                            object kind = SearchList.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aitr(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.aits(), false)))
                             // 錠剤、バトラー
                             {
@@ -578,7 +578,7 @@ namespace EvviZo
                     case DmType.Vaccine:
                         {
                             // ワクチン
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitc()))
                             {
                                 heading = (string)kk.aivj();
                             }
@@ -591,7 +591,7 @@ namespace EvviZo
                     case DmType.Nomi:
                         {
                             // ノミ
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitk()))
                             {
                                 heading = (string)kk.aivj();
                             }
@@ -605,7 +605,7 @@ namespace EvviZo
                     case DmType.KyokenIssueList:
                         {
                             //狂犬
-                            if (our.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
+                            if (SearchList.Rows[0][(string)kk.aisz()].Equals(kk.aitd()))
                             {
                                 heading = (string)kk.aivl();
                             }
@@ -619,7 +619,7 @@ namespace EvviZo
                         {
                             //混合
                             string[] kinds = ClinicSettings.c();
-                            object kind = our.Rows[0][(string)kk.aisz()];
+                            object kind = SearchList.Rows[0][(string)kk.aisz()];
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ahfk(), false)) || Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(kind, kk.ymp(), false)))
                             {
                                 heading = (string)kk.aivm();
@@ -663,7 +663,7 @@ namespace EvviZo
         {
             string title = "";
             //--> 戻り値
-            switch (otq)
+            switch (SelectedDmType)
             {
                 case DmType.Normal:
                     {
@@ -707,7 +707,7 @@ namespace EvviZo
                 case DmType.User4:
                 case DmType.User5:
                     {
-                        title = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(Microsoft.VisualBasic.CompilerServices.Operators.ConcatenateObject(((our.Rows.Count > 0) ? our.Rows[0][(string)kk.aive()] : kk.airf()), kk.aivf()));
+                        title = Microsoft.VisualBasic.CompilerServices.Conversions.ToString(Microsoft.VisualBasic.CompilerServices.Operators.ConcatenateObject(((SearchList.Rows.Count > 0) ? SearchList.Rows[0][(string)kk.aive()] : kk.airf()), kk.aivf()));
                         break;
                     }
                 case DmType.ListCustNo:
@@ -725,7 +725,7 @@ namespace EvviZo
         }
         private void WriteDmText(string text, System.Data.DataTable table)
         {
-            switch (otq)
+            switch (SelectedDmType)
             {
                 case DmType.Normal:
                     {
@@ -734,7 +734,7 @@ namespace EvviZo
                     }
                 case DmType.Filaria:
                     {
-                        xbn(text, table);
+                        WriteDmText_Filaria(text, table);
                         break;
                     }
                 case DmType.Vaccine:
@@ -744,7 +744,7 @@ namespace EvviZo
                     }
                 case DmType.Nomi:
                     {
-                        ovc(text, table);
+                        WriteDmText_Nomi(text, table);
                         break;
                     }
                 case DmType.Kyoken:
@@ -760,7 +760,7 @@ namespace EvviZo
                     }
                 case DmType.Unpaid:
                     {
-                        F(text, table);
+                        WriteDmText_Unpaid(text, table);
                         break;
                     }
                 case DmType.User1:
@@ -769,17 +769,17 @@ namespace EvviZo
                 case DmType.User4:
                 case DmType.User5:
                     {
-                        __n7902699be42c8a8e46fbbb45(text, table);
+                        WriteDmText_User(text, table);
                         break;
                     }
                 case DmType.ListCustNo:
                     {
-                        b(text, table);
+                        WriteDmText_ListCustNo(text, table);
                         break;
                     }
                 case DmType.ListKana:
                     {
-                        Q(text, table);
+                        WriteDmText_ListKana(text, table);
                         break;
                     }
                 case DmType.FileImport:
@@ -873,11 +873,11 @@ namespace EvviZo
         }
         private void WriteDmDetail(string text, System.Data.DataTable table)
         {
-            switch (otq)
+            switch (SelectedDmType)
             {
                 case DmType.Normal:
                     {
-                        r(text, table);
+                        WriteDmDetail_Normal(text, table);
                         break;
                     }
                 case DmType.Filaria:
@@ -887,7 +887,7 @@ namespace EvviZo
                     }
                 case DmType.Vaccine:
                     {
-                        __n2c624232cdd221771294dfbb(text, table);
+                        WriteDmDetail_Vaccine(text, table);
                         break;
                     }
                 case DmType.Nomi:
@@ -898,17 +898,17 @@ namespace EvviZo
                 case DmType.Kyoken:
                 case DmType.KyokenIssueList:
                     {
-                        G(text, table);
+                        WriteDmDetail_Kyoken(text, table);
                         break;
                     }
                 case DmType.PetKind:
                     {
-                        H(text, table);
+                        WriteDmDetail_PetKind(text, table);
                         break;
                     }
                 case DmType.Unpaid:
                     {
-                        z(text, table);
+                        WriteDmDetail_Unpaid(text, table);
                         break;
                     }
                 case DmType.User1:
@@ -917,28 +917,28 @@ namespace EvviZo
                 case DmType.User4:
                 case DmType.User5:
                     {
-                        q(text, table);
+                        WriteDmDetail_User(text, table);
                         break;
                     }
                 case DmType.ListCustNo:
                     {
-                        K(text, table);
+                        WriteDmDetail_ListCustNo(text, table);
                         break;
                     }
                 case DmType.ListKana:
                     {
-                        s(text, table);
+                        WriteDmDetail_ListKana(text, table);
                         break;
                     }
                 case DmType.FileImport:
                     {
-                        r(text, table);
+                        WriteDmDetail_Normal(text, table);
                         break;
                     }
                 case DmType.PickUp:
                     {
                         // 品切れ商品リスト
-                        d(text, table);
+                        WriteDmDetail_PickUp(text, table);
                         break;
                     }
             }

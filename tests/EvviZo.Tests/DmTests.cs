@@ -44,7 +44,7 @@ namespace EvviZo.Tests.Jobs
 			Reflect.Press(Field<Button>(dm, "_btn_dm_nomi_new"));
 
 			Assert.Equal(1, Field<C1DockingTab>(dm, "_c1tab_main").SelectedIndex);
-			Assert.Equal(FormDM.DmType.Nomi, Reflect.Get(dm, "otq"));
+			Assert.Equal(FormDM.DmType.Nomi, Reflect.Get(dm, "SelectedDmType"));
 			Assert.Equal("ノミDM", Field<Label>(dm, "_lbl_dm_title").Text);
 			Assert.Equal(2, Field<C1DockingTab>(dm, "_c1tab_dm_search_type").SelectedIndex);
 			Exception stop = Assert.ThrowsAny<Exception>(() => Reflect.Press(Field<Button>(dm, "_btn_go_serachlist")));
@@ -142,7 +142,7 @@ namespace EvviZo.Tests.Jobs
 				Assert.IsType<TypeInitializationException>(Assert.Single(stops));
 			}
 			Assert.IsType<NotSupportedException>(print);
-			Assert.Equal("FormDM.F", print.Message);
+			Assert.Equal("FormDM.WriteDmText_Unpaid", print.Message);
 			Assert.Contains("FormDM.WriteDmText", print.StackTrace);
 		}
 	}
