@@ -15,7 +15,7 @@ namespace EvviZo
         {
             string updatedAt = DateAndTime.Now.ToString((string)global::g.kk.zfl());
             int sourceCustId = sourceCustomer.w;
-            string customerName = nqt.mf;
+            string customerName = _customer.mf;
             var oldPetCodes = new Dictionary<int, string>();
             for (int i = 0; i < pets.Count; i++)
             {

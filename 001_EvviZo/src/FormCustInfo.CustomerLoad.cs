@@ -31,7 +31,7 @@ namespace EvviZo
                 dataAdapter.Fill(dbDataTable);
 
                 // No matching row returns false before any shared customer field is touched, so
-                // the previous customer's values stay in nqt.
+                // the previous customer's values stay in _customer.
                 if (dbDataTable.Rows.Count == 0)
                 {
                     return false;
@@ -45,91 +45,91 @@ namespace EvviZo
 
                 // These two columns have no DBNull check, so a null there makes the integer
                 // conversion throw and the whole load fails.
-                nqt.me = Conversions.ToInteger(dbDataRow[(string)kk.aduu()].ToString());
-                nqt.w = Conversions.ToInteger(dbDataRow[(string)kk.abrv()].ToString());
-                nqt.mf = dbDataRow[(string)kk.aauf()].ToString();
-                nqt.mg = dbDataRow[(string)kk.abfh()].ToString();
+                _customer.me = Conversions.ToInteger(dbDataRow[(string)kk.aduu()].ToString());
+                _customer.w = Conversions.ToInteger(dbDataRow[(string)kk.abrv()].ToString());
+                _customer.mf = dbDataRow[(string)kk.aauf()].ToString();
+                _customer.mg = dbDataRow[(string)kk.abfh()].ToString();
                 // Text columns map DBNull to an empty string so the shared fields never hold null.
-                nqt.x = (Information.IsDBNull(dbDataRow[(string)kk.zqk()]) ? "" : dbDataRow[(string)kk.zqk()].ToString());
-                nqt.mh = (Information.IsDBNull(dbDataRow[(string)kk.zql()]) ? "" : dbDataRow[(string)kk.zql()].ToString());
-                nqt.g = (Information.IsDBNull(dbDataRow[(string)kk.aaug()]) ? "" : dbDataRow[(string)kk.aaug()].ToString());
-                nqt.c = (Information.IsDBNull(dbDataRow[(string)kk.aauh()]) ? "" : dbDataRow[(string)kk.aauh()].ToString());
+                _customer.x = (Information.IsDBNull(dbDataRow[(string)kk.zqk()]) ? "" : dbDataRow[(string)kk.zqk()].ToString());
+                _customer.mh = (Information.IsDBNull(dbDataRow[(string)kk.zql()]) ? "" : dbDataRow[(string)kk.zql()].ToString());
+                _customer.g = (Information.IsDBNull(dbDataRow[(string)kk.aaug()]) ? "" : dbDataRow[(string)kk.aaug()].ToString());
+                _customer.c = (Information.IsDBNull(dbDataRow[(string)kk.aauh()]) ? "" : dbDataRow[(string)kk.aauh()].ToString());
                 // The value read from this column has every occurrence of the kk.xtr() text
                 // removed before it is stored.
-                nqt.F = (Information.IsDBNull(dbDataRow[(string)kk.abdm()]) ? "" : dbDataRow[(string)kk.abdm()].ToString().Replace((string)kk.xtr(), ""));
-                nqt.b = (Information.IsDBNull(dbDataRow[(string)kk.aaui()]) ? "" : dbDataRow[(string)kk.aaui()].ToString());
-                nqt.Q = (Information.IsDBNull(dbDataRow[(string)kk.aauj()]) ? "" : dbDataRow[(string)kk.aauj()].ToString());
-                nqt.mi = (Information.IsDBNull(dbDataRow[(string)kk.aauk()]) ? "" : dbDataRow[(string)kk.aauk()].ToString());
-                nqt.W = (Information.IsDBNull(dbDataRow[(string)kk.aduv()]) ? "" : dbDataRow[(string)kk.aduv()].ToString());
-                nqt.h = (Information.IsDBNull(dbDataRow[(string)kk.adie()]) ? "" : dbDataRow[(string)kk.adie()].ToString());
-                nqt.e = (Information.IsDBNull(dbDataRow[(string)kk.aaul()]) ? "" : dbDataRow[(string)kk.aaul()].ToString());
-                nqt.mj = (Information.IsDBNull(dbDataRow[(string)kk.aduw()]) ? "" : dbDataRow[(string)kk.aduw()].ToString());
-                nqt.v = (Information.IsDBNull(dbDataRow[(string)kk.adif()]) ? "" : dbDataRow[(string)kk.adif()].ToString());
-                nqt.G = (Information.IsDBNull(dbDataRow[(string)kk.aaum()]) ? "" : dbDataRow[(string)kk.aaum()].ToString());
-                nqt.H = (Information.IsDBNull(dbDataRow[(string)kk.adux()]) ? "" : dbDataRow[(string)kk.adux()].ToString());
-                nqt.r = (Information.IsDBNull(dbDataRow[(string)kk.adig()]) ? "" : dbDataRow[(string)kk.adig()].ToString());
-                nqt.z = (Information.IsDBNull(dbDataRow[(string)kk.aaun()]) ? "" : dbDataRow[(string)kk.aaun()].ToString());
-                nqt.q = (Information.IsDBNull(dbDataRow[(string)kk.aduy()]) ? "" : dbDataRow[(string)kk.aduy()].ToString());
-                nqt.K = (Information.IsDBNull(dbDataRow[(string)kk.adih()]) ? "" : dbDataRow[(string)kk.adih()].ToString());
+                _customer.F = (Information.IsDBNull(dbDataRow[(string)kk.abdm()]) ? "" : dbDataRow[(string)kk.abdm()].ToString().Replace((string)kk.xtr(), ""));
+                _customer.b = (Information.IsDBNull(dbDataRow[(string)kk.aaui()]) ? "" : dbDataRow[(string)kk.aaui()].ToString());
+                _customer.Q = (Information.IsDBNull(dbDataRow[(string)kk.aauj()]) ? "" : dbDataRow[(string)kk.aauj()].ToString());
+                _customer.mi = (Information.IsDBNull(dbDataRow[(string)kk.aauk()]) ? "" : dbDataRow[(string)kk.aauk()].ToString());
+                _customer.W = (Information.IsDBNull(dbDataRow[(string)kk.aduv()]) ? "" : dbDataRow[(string)kk.aduv()].ToString());
+                _customer.h = (Information.IsDBNull(dbDataRow[(string)kk.adie()]) ? "" : dbDataRow[(string)kk.adie()].ToString());
+                _customer.e = (Information.IsDBNull(dbDataRow[(string)kk.aaul()]) ? "" : dbDataRow[(string)kk.aaul()].ToString());
+                _customer.mj = (Information.IsDBNull(dbDataRow[(string)kk.aduw()]) ? "" : dbDataRow[(string)kk.aduw()].ToString());
+                _customer.v = (Information.IsDBNull(dbDataRow[(string)kk.adif()]) ? "" : dbDataRow[(string)kk.adif()].ToString());
+                _customer.G = (Information.IsDBNull(dbDataRow[(string)kk.aaum()]) ? "" : dbDataRow[(string)kk.aaum()].ToString());
+                _customer.H = (Information.IsDBNull(dbDataRow[(string)kk.adux()]) ? "" : dbDataRow[(string)kk.adux()].ToString());
+                _customer.r = (Information.IsDBNull(dbDataRow[(string)kk.adig()]) ? "" : dbDataRow[(string)kk.adig()].ToString());
+                _customer.z = (Information.IsDBNull(dbDataRow[(string)kk.aaun()]) ? "" : dbDataRow[(string)kk.aaun()].ToString());
+                _customer.q = (Information.IsDBNull(dbDataRow[(string)kk.aduy()]) ? "" : dbDataRow[(string)kk.aduy()].ToString());
+                _customer.K = (Information.IsDBNull(dbDataRow[(string)kk.adih()]) ? "" : dbDataRow[(string)kk.adih()].ToString());
                 // From here the value is converted with Conversions.ToString rather than
                 // ToString(), with the same empty-string result for DBNull.
-                nqt.mt = (Information.IsDBNull(dbDataRow[(string)kk.adim()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adim()]));
-                nqt.mu = (Information.IsDBNull(dbDataRow[(string)kk.advk()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advk()]));
-                nqt.J = (Information.IsDBNull(dbDataRow[(string)kk.adii()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adii()]));
-                nqt.V = (Information.IsDBNull(dbDataRow[(string)kk.adin()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adin()]));
-                nqt.D = (Information.IsDBNull(dbDataRow[(string)kk.advl()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advl()]));
-                nqt.R = (Information.IsDBNull(dbDataRow[(string)kk.adij()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adij()]));
-                nqt.mv = (Information.IsDBNull(dbDataRow[(string)kk.adio()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adio()]));
-                nqt.T = (Information.IsDBNull(dbDataRow[(string)kk.advm()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advm()]));
-                nqt.O = (Information.IsDBNull(dbDataRow[(string)kk.adik()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adik()]));
-                nqt.L = (Information.IsDBNull(dbDataRow[(string)kk.adip()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adip()]));
-                nqt.B = (Information.IsDBNull(dbDataRow[(string)kk.advn()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advn()]));
-                nqt.U = (Information.IsDBNull(dbDataRow[(string)kk.adil()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adil()]));
+                _customer.mt = (Information.IsDBNull(dbDataRow[(string)kk.adim()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adim()]));
+                _customer.mu = (Information.IsDBNull(dbDataRow[(string)kk.advk()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advk()]));
+                _customer.J = (Information.IsDBNull(dbDataRow[(string)kk.adii()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adii()]));
+                _customer.V = (Information.IsDBNull(dbDataRow[(string)kk.adin()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adin()]));
+                _customer.D = (Information.IsDBNull(dbDataRow[(string)kk.advl()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advl()]));
+                _customer.R = (Information.IsDBNull(dbDataRow[(string)kk.adij()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adij()]));
+                _customer.mv = (Information.IsDBNull(dbDataRow[(string)kk.adio()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adio()]));
+                _customer.T = (Information.IsDBNull(dbDataRow[(string)kk.advm()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advm()]));
+                _customer.O = (Information.IsDBNull(dbDataRow[(string)kk.adik()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adik()]));
+                _customer.L = (Information.IsDBNull(dbDataRow[(string)kk.adip()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adip()]));
+                _customer.B = (Information.IsDBNull(dbDataRow[(string)kk.advn()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.advn()]));
+                _customer.U = (Information.IsDBNull(dbDataRow[(string)kk.adil()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.adil()]));
                 // DBNull in these decimal columns becomes zero instead of being converted.
-                nqt.mk = (Information.IsDBNull(dbDataRow[(string)kk.aduz()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.aduz()].ToString()));
-                nqt.ml = (Information.IsDBNull(dbDataRow[(string)kk.adva()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.adva()].ToString()));
-                nqt.s = (Information.IsDBNull(dbDataRow[(string)kk.advb()]) ? "" : dbDataRow[(string)kk.advb()].ToString());
-                nqt.d = (Information.IsDBNull(dbDataRow[(string)kk.advc()]) ? "" : dbDataRow[(string)kk.advc()].ToString());
-                nqt.y = (Information.IsDBNull(dbDataRow[(string)kk.advd()]) ? "" : dbDataRow[(string)kk.advd()].ToString());
-                nqt.mn = (Information.IsDBNull(dbDataRow[(string)kk.adve()]) ? "" : dbDataRow[(string)kk.adve()].ToString());
-                nqt.t = (Information.IsDBNull(dbDataRow[(string)kk.advf()]) ? "" : dbDataRow[(string)kk.advf()].ToString());
-                nqt.M = (Information.IsDBNull(dbDataRow[(string)kk.advg()]) ? "" : dbDataRow[(string)kk.advg()].ToString());
+                _customer.mk = (Information.IsDBNull(dbDataRow[(string)kk.aduz()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.aduz()].ToString()));
+                _customer.ml = (Information.IsDBNull(dbDataRow[(string)kk.adva()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.adva()].ToString()));
+                _customer.s = (Information.IsDBNull(dbDataRow[(string)kk.advb()]) ? "" : dbDataRow[(string)kk.advb()].ToString());
+                _customer.d = (Information.IsDBNull(dbDataRow[(string)kk.advc()]) ? "" : dbDataRow[(string)kk.advc()].ToString());
+                _customer.y = (Information.IsDBNull(dbDataRow[(string)kk.advd()]) ? "" : dbDataRow[(string)kk.advd()].ToString());
+                _customer.mn = (Information.IsDBNull(dbDataRow[(string)kk.adve()]) ? "" : dbDataRow[(string)kk.adve()].ToString());
+                _customer.t = (Information.IsDBNull(dbDataRow[(string)kk.advf()]) ? "" : dbDataRow[(string)kk.advf()].ToString());
+                _customer.M = (Information.IsDBNull(dbDataRow[(string)kk.advg()]) ? "" : dbDataRow[(string)kk.advg()].ToString());
                 // DBNull in these boolean columns becomes false instead of being converted.
-                nqt.mo = (Information.IsDBNull(dbDataRow[(string)kk.advh()]) ? false : Conversions.ToBoolean(dbDataRow[(string)kk.advh()].ToString()));
-                nqt.mp = (Information.IsDBNull(dbDataRow[(string)kk.advi()]) ? false : Conversions.ToBoolean(dbDataRow[(string)kk.advi()].ToString()));
-                nqt.mq = (Information.IsDBNull(dbDataRow[(string)kk.advj()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.advj()].ToString()));
+                _customer.mo = (Information.IsDBNull(dbDataRow[(string)kk.advh()]) ? false : Conversions.ToBoolean(dbDataRow[(string)kk.advh()].ToString()));
+                _customer.mp = (Information.IsDBNull(dbDataRow[(string)kk.advi()]) ? false : Conversions.ToBoolean(dbDataRow[(string)kk.advi()].ToString()));
+                _customer.mq = (Information.IsDBNull(dbDataRow[(string)kk.advj()]) ? 0m : Conversions.ToDecimal(dbDataRow[(string)kk.advj()].ToString()));
                 // If any conversion above throws, the fields already assigned keep their new
                 // values while the rest keep the previous customer's, and false is returned.
-                nqt.E = (Information.IsDBNull(dbDataRow[(string)kk.aatn()]) ? "" : dbDataRow[(string)kk.aatn()].ToString());
+                _customer.E = (Information.IsDBNull(dbDataRow[(string)kk.aatn()]) ? "" : dbDataRow[(string)kk.aatn()].ToString());
 
                 // These columns may be absent from the table; only the first one is tested, and
                 // the other four are read assuming they come with it.
                 if (dbDataRow.Table.Columns.Contains((string)kk.acpi()))
                 {
-                    nqt.S = (Information.IsDBNull(dbDataRow[(string)kk.acpi()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpi()]));
-                    nqt.mr = (Information.IsDBNull(dbDataRow[(string)kk.acpk()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpk()]));
-                    nqt.X = (Information.IsDBNull(dbDataRow[(string)kk.acpm()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpm()]));
-                    nqt.N = (Information.IsDBNull(dbDataRow[(string)kk.acpo()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpo()]));
-                    nqt.A = (Information.IsDBNull(dbDataRow[(string)kk.acpq()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpq()]));
+                    _customer.S = (Information.IsDBNull(dbDataRow[(string)kk.acpi()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpi()]));
+                    _customer.mr = (Information.IsDBNull(dbDataRow[(string)kk.acpk()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpk()]));
+                    _customer.X = (Information.IsDBNull(dbDataRow[(string)kk.acpm()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpm()]));
+                    _customer.N = (Information.IsDBNull(dbDataRow[(string)kk.acpo()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpo()]));
+                    _customer.A = (Information.IsDBNull(dbDataRow[(string)kk.acpq()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.acpq()]));
                 }
                 else
                 {
                     // Blanking the fields when the columns are absent keeps values from an earlier
                     // customer from showing through.
-                    nqt.S = "";
-                    nqt.mr = "";
-                    nqt.X = "";
-                    nqt.N = "";
-                    nqt.A = "";
+                    _customer.S = "";
+                    _customer.mr = "";
+                    _customer.X = "";
+                    _customer.N = "";
+                    _customer.A = "";
                 }
                 // This column is optional in the same way and is blanked when absent.
                 if (dbDataRow.Table.Columns.Contains((string)kk.aban()))
                 {
-                    nqt.j = (Information.IsDBNull(dbDataRow[(string)kk.aban()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.aban()]));
+                    _customer.j = (Information.IsDBNull(dbDataRow[(string)kk.aban()]) ? "" : Conversions.ToString(dbDataRow[(string)kk.aban()]));
                 }
                 else
                 {
-                    nqt.j = "";
+                    _customer.j = "";
                 }
                 result = true;
                 return result;

@@ -89,9 +89,9 @@ namespace EvviZo
             internal static string[] υ(object Name, System.DateTime YukoNisu)
             {
                 System.DateTime @this;
-                if ((((FormCustInfo)Name).nqu.aas == 1 && Information.IsDate((object)(((FormCustInfo)Name).nqu.b))))
+                if ((((FormCustInfo)Name)._selectedPet.aas == 1 && Information.IsDate((object)(((FormCustInfo)Name)._selectedPet.b))))
                 {
-                    @this = Conversions.ToDate(((FormCustInfo)Name).nqu.b);
+                    @this = Conversions.ToDate(((FormCustInfo)Name)._selectedPet.b);
                 }
                 else
                 {

@@ -15,14 +15,14 @@ namespace EvviZo
 {
 	public partial class FormCustInfo : Form
 	{
-		private void wb(string imagePath)
+		private void SaveFaceImage(string imagePath)
 		{
             Image image = global::w.EtcFunction.CreateImage(imagePath);
             DateTime now = DateAndTime.Now;
             string timestamp = now.ToString((string)kk.ydn());
             string imageText = this.GetImagePropertyText(image);
             DataTable existing = new DataTable();
-            SqlDataAdapter adapter = new SqlDataAdapter((string)kk.ypv() + global::w.ac.TBL_FACEIMAGE + (string)kk.ypz() + Conversions.ToString(this.nqu.w) + (string)kk.alva(), global::w.ac.ConnectionString1);
+            SqlDataAdapter adapter = new SqlDataAdapter((string)kk.ypv() + global::w.ac.TBL_FACEIMAGE + (string)kk.ypz() + Conversions.ToString(this._selectedPet.w) + (string)kk.alva(), global::w.ac.ConnectionString1);
             try
             {
                 adapter.Fill(existing);
@@ -48,8 +48,8 @@ namespace EvviZo
                     sql.Append((string)kk.alvd());
                     sql.Append((string)kk.alve());
                     sql.Append((string)kk.zfh());
-                    sql.Append(this.nqu.w);
-                    sql.Append((string)kk.zfi() + EscapeSqlLiteral(this.nqu.aao) + (string)kk.ydw());
+                    sql.Append(this._selectedPet.w);
+                    sql.Append((string)kk.zfi() + EscapeSqlLiteral(this._selectedPet.aao) + (string)kk.ydw());
                     sql.Append((string)kk.zfi() + Conversions.ToString(sequence) + (string)kk.ydw());
                     sql.Append((string)kk.zfi() + timestamp + (string)kk.ydw());
                     sql.Append((string)kk.zfi() + EscapeSqlLiteral(imageText) + (string)kk.ydw());
@@ -66,11 +66,11 @@ namespace EvviZo
                         faceImage = new global::w.FaceImage();
                         faceImage.a = newId;
                         faceImage.mz = sequence;
-                        faceImage.my = this.nqu.aao;
-                        faceImage.mx = this.nqu.w;
+                        faceImage.my = this._selectedPet.aao;
+                        faceImage.mx = this._selectedPet.w;
                         faceImage.na = timestamp;
                         faceImage.nb = imageText;
-                        this.nqu.abe.Add(faceImage);
+                        this._selectedPet.abe.Add(faceImage);
                         connection.Close();
                     }
                     finally
@@ -136,12 +136,12 @@ namespace EvviZo
                     {
                         MessageBox.Show((string)kk.alvf() + destPath + (string)kk.aemd(), "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     }
-                    for (int i = 0; i < this.nqu.abe.Count; i++)
+                    for (int i = 0; i < this._selectedPet.abe.Count; i++)
                     {
-                        if (this.nqu.abe[i].a == imageId)
+                        if (this._selectedPet.abe[i].a == imageId)
                         {
-                            this.nqu.abe[i].na = timestamp;
-                            this.nqu.abe[i].nb = imageText;
+                            this._selectedPet.abe[i].na = timestamp;
+                            this._selectedPet.abe[i].nb = imageText;
                             break;
                         }
                     }
@@ -231,16 +231,16 @@ namespace EvviZo
 
         private void cU(System.Object eventSender, System.EventArgs eventArgs)
         {
-            if (!nqu.aao.StartsWith(nqt.mf))
+            if (!_selectedPet.aao.StartsWith(_customer.mf))
             {
-                string Text = (string)kk.akyd() + nqt.mf + (string)kk.akye() + nqu.aao + (string)kk.alcu();
+                string Text = (string)kk.akyd() + _customer.mf + (string)kk.akye() + _selectedPet.aao + (string)kk.alcu();
                 string Caption = (string)kk.altg();
                 MessageBox.Show(Text, Caption, MessageBoxButtons.OK, MessageBoxIcon.Information);
-                this.SetCustDetail(nqt.mf);
-                this.SetPetsDetail(nqt.mf);
+                this.SetCustDetail(_customer.mf);
+                this.SetPetsDetail(_customer.mf);
                 return;
             }
-            if (!this.a(nqu.w, nqt.w))
+            if (!this.IsPetOfCustomer(_selectedPet.w, _customer.w))
             {
                 return;
             }
@@ -248,7 +248,7 @@ namespace EvviZo
             {
                 return;
             }
-            switch (nqu.aas)
+            switch (_selectedPet.aas)
             {
                 case 0:
                     if (!global::w.ClinicSettings.xje() && !this.s(null))
@@ -260,8 +260,8 @@ namespace EvviZo
                 case 2:
                 case 3:
                     {
-                        string text = (string)kk.xua() + nqu.c + (string)kk.agai();
-                        switch (nqu.aas)
+                        string text = (string)kk.xua() + _selectedPet.c + (string)kk.agai();
+                        switch (_selectedPet.aas)
                         {
                             case 1:
                                 text += (string)kk.alth() + (string)kk.altj();
@@ -288,11 +288,11 @@ namespace EvviZo
             this.tF(eventSender, eventArgs);
         }
 
-		private int wxy()
+		private int GetLastSpecId()
 		{
 			int lastSpecId = -1;
 			string sql = (string)kk.afpz() + global::w.ac.TBL_SPEC;
-			sql = sql + (string)kk.ypz() + Conversions.ToString(this.nqu.w);
+			sql = sql + (string)kk.ypz() + Conversions.ToString(this._selectedPet.w);
 			sql += (string)kk.altf();
 			try
 			{
@@ -316,9 +316,9 @@ namespace EvviZo
 			return lastSpecId;
 		}
 
-		private void w7(string customerCode)
+		private void LoadSpecTable(string customerCode)
 		{
-			this.nre = new DataTable();
+			this._specTable = new DataTable();
 			StringBuilder sql = new StringBuilder();
 			sql.Append((string)kk.afpj());
 			sql.Append((string)kk.zgd());
@@ -339,7 +339,7 @@ namespace EvviZo
 			SqlDataAdapter adapter = new SqlDataAdapter(sql.ToString(), global::w.ac.ConnectionString1);
 			try
 			{
-				adapter.Fill(this.nre);
+				adapter.Fill(this._specTable);
 			}
 			finally
 			{
@@ -349,7 +349,7 @@ namespace EvviZo
 				}
 			}
 			List<int> missingIds = new List<int>();
-			foreach (DataRow row in this.nre.Rows)
+			foreach (DataRow row in this._specTable.Rows)
 			{
 				if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(row[(string)kk.aeci()])))
 				{
@@ -381,7 +381,7 @@ namespace EvviZo
 							((IDisposable)detailAdapter).Dispose();
 						}
 					}
-					DataRow specRow = this.nre.Select((string)kk.afpy() + Conversions.ToString(specId))[0];
+					DataRow specRow = this._specTable.Select((string)kk.afpy() + Conversions.ToString(specId))[0];
 					if (detailTable.Rows.Count > 0)
 					{
 						specRow[(string)kk.aeci()] = Conversions.ToDecimal(detailTable.Rows[0][(string)kk.aeci()]);
@@ -408,7 +408,7 @@ namespace EvviZo
                 {
                     string code = Conversions.ToString(grid[grid.Row, grid.Cols[(string)kk.yiw()].Index]);
                     global::w.PetRecord found = null;
-                    foreach (global::w.PetRecord current in this.nqv)
+                    foreach (global::w.PetRecord current in this._pets)
                     {
                         if (Operators.CompareString(current.aao, code, false) == 0)
                         {
@@ -424,11 +424,11 @@ namespace EvviZo
 		{
 			foreach (FormCustInfo.BtnHostClass host in this.nrf)
 			{
-				host.wv();
+				host.UpdatePosition();
 			}
 		}
 
-		private bool a(int specId, global::C1.Win.C1FlexGrid.C1FlexGrid grid)
+		private bool DeleteSpec(int specId, global::C1.Win.C1FlexGrid.C1FlexGrid grid)
 		{
 			bool deleted = false;
 			int rowIndex = grid.FindRow(specId, grid.Rows.Fixed, grid.Cols[(string)kk.yhl()].Index, false);
@@ -441,17 +441,17 @@ namespace EvviZo
 			else
 			{
 				string customerCode = Conversions.ToString(grid[rowIndex, (string)kk.yiw()]);
-				string ownerName = this.nqt.x + this.nqt.mh;
+				string ownerName = this._customer.x + this._customer.mh;
 				string specText = Conversions.ToString(grid[rowIndex, (string)kk.yjw()]);
 				string message = (string)kk.afop();
 				DialogCommon dialogCommon = new DialogCommon(ownerName, customerCode, specText, message, (string)kk.afoq(), SystemIcons.Exclamation);
 
 				if (dialogCommon.ShowDialog(this) == DialogResult.Yes)
 				{
-					if (!this.wyk(specId))
+					if (!this.SpecExists(specId))
 					{
 						MessageBox.Show((string)kk.afor(), (string)kk.afos(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-						this.wh(this.nqt.mf);
+						this.ReloadSpecList(this._customer.mf);
 						result = false;
 						return result;
 					}
@@ -492,7 +492,7 @@ namespace EvviZo
 					{
 						try
 						{
-							int historyKey = Conversions.ToInteger(this.nre.Select((string)kk.afpy() + Conversions.ToString(specId))[0][(string)kk.yha()]);
+							int historyKey = Conversions.ToInteger(this._specTable.Select((string)kk.afpy() + Conversions.ToString(specId))[0][(string)kk.yha()]);
 							global::w.EtcFunction.UpdateVitaCR_VFile_PetInf(historyKey, customerCode, specId, (string)kk.akwa(), (string)kk.afou(), (string)kk.aazf(), specSummary, "", 0m);
 						}
 						catch (Exception ex2)
@@ -507,7 +507,7 @@ namespace EvviZo
 			return result;
 		}
 
-		private bool wyk(int specId)
+		private bool SpecExists(int specId)
 		{
 			bool exists = false;
 			SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1);
@@ -541,7 +541,7 @@ namespace EvviZo
 
 		private void __nff7701fed5561cb6ae7948f3(int value)
 		{
-			this.__n6feef63f8952711d57fe599f(value);
+			this.OutputPetNoChange(value);
 		}
 
 		private void b(object sender, global::C1.Win.C1FlexGrid.OwnerDrawCellEventArgs e)
@@ -555,13 +555,13 @@ namespace EvviZo
                 {
                     if (Operators.ConditionalCompareObjectNotEqual(global::w.EtcFunction.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
-                        e.Style = grid.Styles[this.nqj];
+                        e.Style = grid.Styles[this._amountSpecStyle];
                         e.DrawCell();
                     }
                 }
                 else if (Operators.CompareString(colName, (string)kk.zll(), false) == 0 && this.nrg.Rows.Count > 0 && Conversions.ToBoolean(this.nrg.Rows[checked(e.Row - grid.Rows.Fixed)][(string)kk.afdj()]))
                 {
-                    this.a(e);
+                    this.DrawCheckMark(e);
                 }
                 e.Handled = true;
             }
@@ -578,7 +578,7 @@ namespace EvviZo
                 {
                     if (Operators.ConditionalCompareObjectNotEqual(global::w.EtcFunction.CastNumericFromCurrencyStr(Conversions.ToString(grid[e.Row, e.Col]).Replace((string)kk.yzd(), "")), 0, false))
                     {
-                        e.Style = grid.Styles[this.nqk];
+                        e.Style = grid.Styles[this._amountSalesStyle];
                         e.DrawCell();
                     }
                 }
@@ -586,25 +586,25 @@ namespace EvviZo
                 {
                     if (this.nrh.Rows.Count > 0 && Conversions.ToBoolean(this.nrh.Rows[checked(e.Row - grid.Rows.Fixed)][(string)kk.zij()]))
                     {
-                        this.a(e);
+                        this.DrawCheckMark(e);
                     }
                 }
                 else if (Operators.CompareString(colName, (string)kk.zll(), false) == 0)
                 {
                     if (this.nrh.Rows.Count > 0 && Conversions.ToBoolean(this.nrh.Rows[checked(e.Row - grid.Rows.Fixed)][(string)kk.zik()]))
                     {
-                        this.a(e);
+                        this.DrawCheckMark(e);
                     }
                 }
                 else if (Operators.CompareString(colName, (string)kk.afbq(), false) == 0 && this.nrh.Rows.Count > 0 && Conversions.ToBoolean(this.nrh.Rows[checked(e.Row - grid.Rows.Fixed)][(string)kk.zil()]))
                 {
-                    this.a(e);
+                    this.DrawCheckMark(e);
                 }
                 e.Handled = true;
             }
 		}
 
-		private void a(C1.Win.C1FlexGrid.OwnerDrawCellEventArgs args)
+		private void DrawCheckMark(C1.Win.C1FlexGrid.OwnerDrawCellEventArgs args)
 		{
 			Pen pen = new Pen(Color.FromArgb(64, 64, 96), 2f);
 			Point corner = new Point(checked((int)Math.Round((double)args.Bounds.Left + (double)(args.Bounds.Right - args.Bounds.Left) / 2.0 - 1.0)), checked((int)Math.Round((double)args.Bounds.Bottom - (double)(args.Bounds.Bottom - args.Bounds.Top) / 3.0)));

@@ -12,7 +12,7 @@ namespace EvviZo
 	    /// CSV line into the export folder. Returns false only when a folder, query or write step
 	    /// fails; an unknown customer id shows a message but still returns true.
 	    /// </summary>
-	    private bool __n6b86b273ff34fce19d6b804e(string as_cust_id) {
+	    private bool ExportCustomerCsv(string as_cust_id) {
 	        string ls_dir_name = global::w.ClinicSettings.xjj();
 	        string ls_drive_name;
 	
@@ -265,67 +265,67 @@ namespace EvviZo
 
 	
 	    // 外部連携
-	    private void wxi()
+	    private void OutputToLinkedSystems()
 	    {
 	        // The Light product type never sends data to external systems, whatever the per-device
 	        // settings are.
 	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light) {
 	            if (global::w.ClinicSettings.IsUseFcr() == true) {
-	                wxj();
+	                OutputFcr();
 	            }
 
 	            if (global::w.ClinicSettings.IsUseRegius() == true) {
-	                wxk();
+	                OutputRegius();
 	            }
 
 	            // VitaCR output on a customer change needs both the device setting and the
 	            // change-trigger setting to be on.
 	            if (global::w.ClinicSettings.IsUseVitaCR() == true && global::w.ClinicSettings.IsOutputVitaCR_ByCustChange() == true) {
-	                wxl();
+	                OutputVitaCR();
 	            }
 	        }
 
 	    }
 
 	    // 富士フイルムFCR連携
-	    private void wxj(){
+	    private void OutputFcr(){
 
-	        string ls_cust_id = nqu.aao;
-	        string ls_cust_name = nqt.x;
-	        string ls_cust_name_ruby = nqt.g;
-	        string ls_pet_name = nqu.c;
-	        string ls_pet_name_ruby = nqu.g;
+	        string ls_cust_id = _selectedPet.aao;
+	        string ls_cust_name = _customer.x;
+	        string ls_cust_name_ruby = _customer.g;
+	        string ls_pet_name = _selectedPet.c;
+	        string ls_pet_name_ruby = _selectedPet.g;
 	        // A value that is not a valid date becomes an empty birthday instead of throwing.
-	        string ls_birth_day = (Information.IsDate(nqu.F) == false ? "" : Conversions.ToDate(nqu.F).ToString((string)global::g.kk.aaxd()));
-	        string ls_sex = global::w.EtcFunction.GetFcrSex(nqu.aat);
+	        string ls_birth_day = (Information.IsDate(_selectedPet.F) == false ? "" : Conversions.ToDate(_selectedPet.F).ToString((string)global::g.kk.aaxd()));
+	        string ls_sex = global::w.EtcFunction.GetFcrSex(_selectedPet.aat);
 
 	        global::w.EtcFunction.OutputFcr(ls_cust_id, ls_cust_name, ls_cust_name_ruby, ls_pet_name, ls_pet_name_ruby, ls_birth_day, ls_sex);
 	    }
 
 	    // レジアス連携
-	    private void wxk(){
-	        string ls_cust_id = nqu.aao;
-	        string ls_cust_name = nqt.x;
-	        string ls_cust_name_ruby = nqt.g;
-	        string ls_pet_name = nqu.c;
-	        string ls_pet_name_ruby = nqu.g;
-	        string ls_birth_day = (Information.IsDate(nqu.F) == false ? "" : Conversions.ToDate(nqu.F).ToString((string)global::g.kk.aaxd()));
-	        string ls_sex = global::w.EtcFunction.GetRegiusSex(nqu.aat);
+	    private void OutputRegius(){
+	        string ls_cust_id = _selectedPet.aao;
+	        string ls_cust_name = _customer.x;
+	        string ls_cust_name_ruby = _customer.g;
+	        string ls_pet_name = _selectedPet.c;
+	        string ls_pet_name_ruby = _selectedPet.g;
+	        string ls_birth_day = (Information.IsDate(_selectedPet.F) == false ? "" : Conversions.ToDate(_selectedPet.F).ToString((string)global::g.kk.aaxd()));
+	        string ls_sex = global::w.EtcFunction.GetRegiusSex(_selectedPet.aat);
 
 	        global::w.EtcFunction.OutputRegius(ls_cust_id, ls_cust_name, ls_cust_name_ruby, ls_pet_name, ls_pet_name_ruby, ls_birth_day, ls_sex);
 	
 	    }
 
 	    // vitCR連携
-	    private void wxl(){
-	        string ls_cust_id = nqu.aao;
-	        string ls_cust_name = nqt.x;
-	        string ls_pet_name = nqu.c;
-	        int ln_sex = global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat);
-	        string ls_birth_day = wyn(nqu.F);
-	        string ls_cust_tel = nqt.F;
-	        string ls_code_id = nqt.b;
-	        string ls_state = nqt.Q;
+	    private void OutputVitaCR(){
+	        string ls_cust_id = _selectedPet.aao;
+	        string ls_cust_name = _customer.x;
+	        string ls_pet_name = _selectedPet.c;
+	        int ln_sex = global::w.EtcFunction.GetVitaCR_VFile_Sex(_selectedPet.aat);
+	        string ls_birth_day = wyn(_selectedPet.F);
+	        string ls_cust_tel = _customer.F;
+	        string ls_code_id = _customer.b;
+	        string ls_state = _customer.Q;
 	        // 電話番号の区切りを付け直す
 	        ls_cust_tel = ls_cust_tel.Replace((string)global::g.kk.xtr(), "");
 	        // The first three digits are split off and a new separator is inserted. After the old
@@ -343,17 +343,17 @@ namespace EvviZo
 	    // vitaCR連携ボタンクリック
 	    private  void ty(object sender, EventArgs e) {
             // Stops here when the check on the two records fails, so nothing is sent.
-            if (a(nqu.w, nqt.w) == false) {
+            if (IsPetOfCustomer(_selectedPet.w, _customer.w) == false) {
 	            return;
             }
 
-	        int ln_sex = global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat);
+	        int ln_sex = global::w.EtcFunction.GetVitaCR_VFile_Sex(_selectedPet.aat);
 
 	        // A sex code of 0 is not sent. The user is told instead.
 	        if (ln_sex == 0) {
 	            MessageBox.Show((string)global::g.kk.aljg(), (string)global::g.kk.aljh(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 	        } else {
-	            wxl();
+	            OutputVitaCR();
 	        }
 	    }
 
@@ -364,7 +364,7 @@ namespace EvviZo
 	    }
 
 	    // すごだせCR連携
-	    private void wG(string as_value){
+	    private void OutputSugodase(string as_value){
 	
 	        // Uses the same Light product check as the other external links before sending.
 	        if (global::w.EtcFunction.xet() != global::w.ac.ProductType.Light && global::w.ClinicSettings.xis()) {
@@ -374,14 +374,14 @@ namespace EvviZo
 	    }
 
 	    // ラボクオールCR連携
-	    private void __na9c7d3f3c1a0267175cb4b6f(int an_value) {
+	    private void OutputLaboqual(int an_value) {
 	        if (global::w.ClinicSettings.xix()) {
 	            global::w.EtcFunction.xgb(an_value);
 	        }
 	    }
 
 	    // ペピイ連携
-	    private void __n8241649609f88ccd2a0a5b23(int an_value)
+	    private void OutputPepy(int an_value)
 	    {
 	        if (global::w.ClinicSettings.xjc()) {
 	            global::w.EtcFunction.rqu(an_value);
@@ -390,10 +390,10 @@ namespace EvviZo
 	    }
 
 	    // ツールチップ作成
-	    private void wxn() {
+	    private void CreateToolTips() {
 
-		    // The tooltip is tied to nck, so it is disposed together with that container.
-		    nsw = new ToolTip(nck);
+		    // The tooltip is tied to components, so it is disposed together with that container.
+		    nsw = new ToolTip(components);
 		    // The delays are in milliseconds: 0.5 s before the tip shows, 0.1 s between tips, and
 		    // 5 s before it hides.
 		    nsw.InitialDelay = 500;

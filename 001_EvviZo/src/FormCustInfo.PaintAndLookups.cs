@@ -414,7 +414,7 @@ namespace EvviZo
         {
             try
             {
-                string path = nqu.aao;
+                string path = _selectedPet.aao;
 
 
                 string s = Application.StartupPath + g.kk.alqz();
@@ -497,7 +497,7 @@ namespace EvviZo
             var slipno = "";
 
             var ck = ag.xjb();
-            string[] txr_Lines = Strings.Split(this.a(ck, nqu), (string)g.kk.ypl());
+            string[] txr_Lines = Strings.Split(this.ReadLinkInfoFile(ck, _selectedPet), (string)g.kk.ypl());
 
 
             if (txr_Lines.Length >= 3)
@@ -507,7 +507,7 @@ namespace EvviZo
                 slipno = txr_Lines[2];
             }
 
-            this.a(target, options, info, proname, slipno);
+            this.SetLinkInfoToPetNote(target, options, info, proname, slipno);
 
 
 

@@ -14,16 +14,16 @@ namespace EvviZo
 
     public partial class FormCustInfo : Form
     {
-        private void ntf(string custId, bool includeAll = false)
+        private void LoadPetList(string custId, bool includeAll = false)
         {
             global::w.EtcFunction.xgr(custId);
             try
             {
-                this.nqv.Clear();
-                if (this.nta != null)
+                this._pets.Clear();
+                if (this._petTable != null)
                 {
-                    this.nta.Dispose();
-                    this.nta = null;
+                    this._petTable.Dispose();
+                    this._petTable = null;
                 }
                 StringBuilder sb = new StringBuilder();
                 sb.Append((string)kk.ypv() + ac.TBL_PETDATA);
@@ -44,7 +44,7 @@ namespace EvviZo
                 }
                 if (dtnpd.Rows.Count != 0)
                 {
-                    this.nta = dtnpd.Copy();
+                    this._petTable = dtnpd.Copy();
                     foreach (DataRow row in dtnpd.Select((string)kk.adtv() + custId + (string)kk.ydw()))
                     {
                         global::w.PetRecord pet = new global::w.PetRecord();
@@ -107,8 +107,8 @@ namespace EvviZo
                         pet.p = (row[(string)kk.adut()] is DBNull) ? "" : Conversions.ToString(row[(string)kk.adut()]);
                         pet.Z = (row[(string)kk.ykx()] is DBNull) ? "" : Conversions.ToString(row[(string)kk.ykx()]);
                         pet.I = (row[(string)kk.ymc()] is DBNull) ? "" : Conversions.ToString(row[(string)kk.ymc()]);
-                        this.a(ref pet);
-                        this.nqv.Add(pet);
+                        this.LoadPetFaceImage(ref pet);
+                        this._pets.Add(pet);
                     }
                 }
             }
@@ -121,7 +121,7 @@ namespace EvviZo
             }
         }
         
-        internal void wxw()
+        internal void UpdateVitaCRPetInfo()
         {
             try
             {
@@ -151,7 +151,7 @@ namespace EvviZo
             }
         }
         
-        private int wym(string firstTime, string secondTime)
+        private int GetMillisecondsBetween(string firstTime, string secondTime)
         {
             int result = -1;
             try
@@ -185,17 +185,17 @@ namespace EvviZo
 
         public class BtnHostClass
         {
-            internal C1.Win.C1FlexGrid.C1FlexGrid a;
-            internal Button tpr;
-            internal C1.Win.C1FlexGrid.Row tps;
-            internal C1.Win.C1FlexGrid.Column tpt;
+            internal C1.Win.C1FlexGrid.C1FlexGrid Grid;
+            internal Button HostedButton;
+            internal C1.Win.C1FlexGrid.Row HostRow;
+            internal C1.Win.C1FlexGrid.Column HostColumn;
 
             internal BtnHostClass(C1.Win.C1FlexGrid.C1FlexGrid grid, Button button, int row, int col)
             {
-                this.a = grid;
-                this.tpr = button;
-                this.tps = grid.Rows[row];
-                this.tpt = grid.Cols[col];
+                this.Grid = grid;
+                this.HostedButton = button;
+                this.HostRow = grid.Rows[row];
+                this.HostColumn = grid.Cols[col];
                 try
                 {
                     grid.Controls.Add(button);
@@ -206,15 +206,15 @@ namespace EvviZo
                     ProjectData.ClearProjectError();
                 }
             }
-            internal void bH()
+            internal void RemoveButton()
             {
-                this.a.Controls.Remove(this.tpr);
-                this.tpr = null;
+                this.Grid.Controls.Remove(this.HostedButton);
+                this.HostedButton = null;
             }
-            internal bool wv()
+            internal bool UpdatePosition()
             {
-                int rowIndex = this.tps.Index;
-                int colIndex = this.tpt.Index;
+                int rowIndex = this.HostRow.Index;
+                int colIndex = this.HostColumn.Index;
                 bool flag;
                 if ((rowIndex < 0) || (colIndex < 0))
                 {
@@ -222,16 +222,16 @@ namespace EvviZo
                 }
                 else
                 {
-                    Rectangle rectangle = this.a.GetCellRect(rowIndex, colIndex, false);
-                    if ((rectangle.Width > 0) && (rectangle.Height > 0) && rectangle.IntersectsWith(this.a.ClientRectangle))
+                    Rectangle rectangle = this.Grid.GetCellRect(rowIndex, colIndex, false);
+                    if ((rectangle.Width > 0) && (rectangle.Height > 0) && rectangle.IntersectsWith(this.Grid.ClientRectangle))
                     {
-                        this.tpr.Bounds = rectangle;
-                        this.tpr.Visible = true;
+                        this.HostedButton.Bounds = rectangle;
+                        this.HostedButton.Visible = true;
                         flag = true;
                     }
                     else
                     {
-                        this.tpr.Visible = false;
+                        this.HostedButton.Visible = false;
                         flag = true;
                     }
                 }
@@ -263,9 +263,9 @@ namespace EvviZo
             {
                 try
                 {
-                    if (disposing && (((FormCustInfo) obj).nck != null))
+                    if (disposing && (((FormCustInfo) obj).components != null))
                     {
-                        ((FormCustInfo) obj).nck.Dispose();
+                        ((FormCustInfo) obj).components.Dispose();
                     }
                 }
                 finally

@@ -260,7 +260,7 @@ namespace EvviZo
                 {
                     cn.Open();
                     cm = new System.Data.SqlClient.SqlCommand(str_sql, cn);
-                    str_content = nqu.abc;
+                    str_content = _selectedPet.abc;
                     cm.Parameters.AddWithValue(global::g.kk.albw(), str_content);
                     cm.ExecuteNonQuery();
                 }
@@ -332,17 +332,17 @@ namespace EvviZo
             }
 
             // 現在顧客のペット数が１であるかどうか
-            bool is_only_1_pet = nqv.Count == 1;
+            bool is_only_1_pet = _pets.Count == 1;
 
             // 現在表示している顧客の情報
-            w.CustomerRecord fm_cust_current = nqt.mw();
-            w.PetRecord fe_pet_selected = nqu.Clone();
+            w.CustomerRecord fm_cust_current = _customer.mw();
+            w.PetRecord fe_pet_selected = _selectedPet.Clone();
 
             // - - - - - - - - - - - - - - - - - -
 
             if (dialog.is_exclude)  // 当該ペットの除外
             {
-                if (!is_only_1_pet && !(ConfirmExcludedPet(nqu)))
+                if (!is_only_1_pet && !(ConfirmExcludedPet(_selectedPet)))
                 {
                     return;
                 }
@@ -361,10 +361,10 @@ namespace EvviZo
                     is_only_1_pet = false;
                 }
 
-                if (this.a(nqu, customer_id_movedest, custname_movedest, karte_no_movedest))
+                if (this.MovePetToCustomer(_selectedPet, customer_id_movedest, custname_movedest, karte_no_movedest))
                 {
                     SetCustDetail(new_customer_no);
-                    F(new_customer_no, karte_no_movedest);
+                    ShowCustomerAndSelectPet(new_customer_no, karte_no_movedest);
                 }
             }
             else if (dialog.is_splite)  // ペットの分割
@@ -385,7 +385,7 @@ namespace EvviZo
 
                     if (frm_cust_petsplit.is_registered)
                     {
-                        this.a(fm_cust_split);
+                        this.ReadCustomerId(fm_cust_split);
 
                         int customer_id_split = fm_cust_split.w;
                         string is_split = fm_cust_split.x + global::g.kk.xtr() + fm_cust_split.mh;
@@ -395,14 +395,14 @@ namespace EvviZo
                         }
                         string customer_no_split = fm_cust_split.mf + global::g.kk.alxf();
 
-                        if (this.a(nqu, customer_id_split, is_split, customer_no_split))
+                        if (this.MovePetToCustomer(_selectedPet, customer_id_split, is_split, customer_no_split))
                         {
                             // 現在顧客情報の更新
                             System.Data.SqlClient.SqlConnection cn = new System.Data.SqlClient.SqlConnection(global::w.ac.ConnectionString1);
                             try
                             {
                                 cn.Open();
-                                System.Data.SqlClient.SqlCommand cm = new System.Data.SqlClient.SqlCommand(global::g.kk.yyj() + global::w.ac.TBL_CUSTDATA + global::g.kk.albx() + EscapeSqlLiteral(nqu.o) + global::g.kk.alxg() + Conversions.ToString(customer_id_split) + global::g.kk.yqa(), cn);
+                                System.Data.SqlClient.SqlCommand cm = new System.Data.SqlClient.SqlCommand(global::g.kk.yyj() + global::w.ac.TBL_CUSTDATA + global::g.kk.albx() + EscapeSqlLiteral(_selectedPet.o) + global::g.kk.alxg() + Conversions.ToString(customer_id_split) + global::g.kk.yqa(), cn);
                                 cm.ExecuteNonQuery();
                             }
                             finally
@@ -412,13 +412,13 @@ namespace EvviZo
                             }
 
                             SetCustDetail(customer_no_split.Split('-')[0]);
-                            F(customer_no_split.Split('-')[0], customer_no_split);
+                            ShowCustomerAndSelectPet(customer_no_split.Split('-')[0], customer_no_split);
 
                             if (global::w.ClinicSettings.xis())
                             {
                                 global::w.EtcFunction.xfb(customer_no_split);
                             }
-                            __na9c7d3f3c1a0267175cb4b6f(customer_id_split);
+                            OutputLaboqual(customer_id_split);
                         }
                         else
                         {
@@ -447,7 +447,7 @@ namespace EvviZo
                 // 除外
                 if (dialog.is_exclude)
                 {
-                    this.a(nqt, nqv);
+                    this.SaveAsTypeAWithMonitored(_customer, _pets);
 
                     // 顧客情報が空だが、物理的には残っていた場合
                     if (global::w.EtcFunction.IsCustEmpty())
@@ -469,13 +469,13 @@ namespace EvviZo
 
                     // 通知バーを更新できるように外部保持
                     SetPetsDetail(recent_w);
-                    global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+                    global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = _customer.mf;
 
                 }
                 // 移動または分割
                 else
                 {
-                    this.a(fm_cust_current, new List<w.PetRecord>());
+                    this.SaveAsTypeAWithMonitored(fm_cust_current, new List<w.PetRecord>());
 
                     global::w.EtcFunction.ShowNotice((string)global::g.kk.alxi() + (!dialog.is_move ? (string)global::g.kk.alxj() : (string)global::g.kk.alxk()) + (string)global::g.kk.akyi());
                 }
@@ -791,7 +791,7 @@ namespace EvviZo
             if (global::w.EtcFunction.xet() == global::w.ac.ProductType.Light)
             {
                 // 情報画面の更新
-                wb(str_path);
+                SaveFaceImage(str_path);
                 return;
             }
 
@@ -800,7 +800,7 @@ namespace EvviZo
             // 最大の画像コントロール番号
             System.Data.DataTable dt = new System.Data.DataTable();
             {
-                System.Data.SqlClient.SqlDataAdapter ad = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_FACEIMAGE + global::g.kk.ypz() + Conversions.ToString(nqu.w) + global::g.kk.alva(), global::w.ac.ConnectionString1);
+                System.Data.SqlClient.SqlDataAdapter ad = new System.Data.SqlClient.SqlDataAdapter(global::g.kk.ypv() + global::w.ac.TBL_FACEIMAGE + global::g.kk.ypz() + Conversions.ToString(_selectedPet.w) + global::g.kk.alva(), global::w.ac.ConnectionString1);
                 try
                 {
                     ad.Fill(dt);
@@ -840,9 +840,9 @@ namespace EvviZo
                 sb.Append(global::g.kk.zfh());
 
                 {
-                    sb.Append(nqu.w);
+                    sb.Append(_selectedPet.w);
 
-                    sb.Append(global::g.kk.zfi() + EscapeSqlLiteral(nqu.aao) + global::g.kk.ydw());
+                    sb.Append(global::g.kk.zfi() + EscapeSqlLiteral(_selectedPet.aao) + global::g.kk.ydw());
 
                     sb.Append(global::g.kk.zfi() + Conversions.ToString(int_ctn) + global::g.kk.ydw());
                     sb.Append(global::g.kk.zfi() + EscapeSqlLiteral(str_today) + global::g.kk.ydw());
@@ -869,11 +869,11 @@ namespace EvviZo
                     fe_face = new w.FaceImage();
                     fe_face.a = int_No;
                     fe_face.mz = int_ctn;
-                    fe_face.my = nqu.aao;
-                    fe_face.mx = nqu.w;
+                    fe_face.my = _selectedPet.aao;
+                    fe_face.mx = _selectedPet.w;
                     fe_face.na = str_today;
                     fe_face.nb = str_time;
-                    nqu.abe.Add(fe_face);
+                    _selectedPet.abe.Add(fe_face);
 
                     cn.Close();
                 }

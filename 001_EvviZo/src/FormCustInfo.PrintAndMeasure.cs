@@ -93,11 +93,11 @@ namespace EvviZo
                     if ((bool)Conversions.ToBoolean(srcDataRow[(string)g.kk.alkh()]))
                     {
 
-                        strClinicName2 = nqu.aao;
+                        strClinicName2 = _selectedPet.aao;
                     }
                     else
                     {
-                        strClinicName2 = nqt.mf;
+                        strClinicName2 = _customer.mf;
                     }
 
                     sect.Fields[(string)g.kk.alke()].Value = strClinicName2;
@@ -129,7 +129,7 @@ namespace EvviZo
                     // 文字設定を行う
                     objFont = new Font((string)Conversions.ToString(srcDataRow[(string)g.kk.alkf()]), (float)Conversions.ToSingle(srcDataRow[(string)g.kk.alkm()]));
                     sect.Fields[(string)g.kk.ahbe()].Font = (C1.C1Report.Util.FontHolder)objFont;
-                    strHospComment2 = nqt.x + (string)g.kk.xtr() + nqt.mh;
+                    strHospComment2 = _customer.x + (string)g.kk.xtr() + _customer.mh;
                     sect.Fields[(string)g.kk.ahbe()].Value = strHospComment2;
 
                     // 表示位置を設定
@@ -157,13 +157,13 @@ namespace EvviZo
                     // 文字設定を行う
                     objFont = new Font((string)Conversions.ToString(srcDataRow[(string)g.kk.alkf()]), (float)Conversions.ToSingle(srcDataRow[(string)g.kk.alks()]));
                     sect.Fields[(string)g.kk.yjb()].Font = (C1.C1Report.Util.FontHolder)objFont;
-                    sect.Fields[(string)g.kk.yjb()].Value = nqu.c;
+                    sect.Fields[(string)g.kk.yjb()].Value = _selectedPet.c;
 
                     // 表示位置を設定
                     sect.Fields[(string)g.kk.yjb()].Left = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.alkt()]));
                     sect.Fields[(string)g.kk.yjb()].Top = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.alku()]));
                     sect.Fields[(string)g.kk.yjb()].Width = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.alkv()]));
-                    sect.Fields[(string)g.kk.yjb()].Height = (double)GetTextHeight(nqu.c, objFont);
+                    sect.Fields[(string)g.kk.yjb()].Height = (double)GetTextHeight(_selectedPet.c, objFont);
                     sect.Fields[(string)g.kk.yjb()].ForeColor = ColorTranslator.FromWin32((int)Conversions.ToInteger(srcDataRow[(string)g.kk.alkw()]));
                 }
                 else
@@ -182,13 +182,13 @@ namespace EvviZo
                     // 文字設定を行う
                     objFont = new Font((string)Conversions.ToString(srcDataRow[(string)g.kk.alkf()]), (float)Conversions.ToSingle(srcDataRow[(string)g.kk.alkz()]));
                     sect.Fields[(string)g.kk.alky()].Font = (C1.C1Report.Util.FontHolder)objFont;
-                    sect.Fields[(string)g.kk.alky()].Value = nqu.Q;
+                    sect.Fields[(string)g.kk.alky()].Value = _selectedPet.Q;
 
                     // 表示位置を設定
                     sect.Fields[(string)g.kk.alky()].Left = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.alla()]));
                     sect.Fields[(string)g.kk.alky()].Top = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.allb()]));
                     sect.Fields[(string)g.kk.alky()].Width = MmToTwip(RuntimeHelpers.GetObjectValue(srcDataRow[(string)g.kk.allc()]));
-                    sect.Fields[(string)g.kk.alky()].Height = (double)GetTextHeight(nqu.Q, objFont);
+                    sect.Fields[(string)g.kk.alky()].Height = (double)GetTextHeight(_selectedPet.Q, objFont);
                     sect.Fields[(string)g.kk.alky()].ForeColor = ColorTranslator.FromWin32((int)Conversions.ToInteger(srcDataRow[(string)g.kk.alld()]));
                 }
                 else
@@ -238,10 +238,10 @@ namespace EvviZo
                 {
                     // セクションを取得
                     //ロゴ表示（診療科の写真があるかないか確認）
-                    if (nqu.abe.Count > 0)
+                    if (_selectedPet.abe.Count > 0)
                     {
                         //最後の1件を表示させるようにする
-                        w.FaceImage item = nqu.abe[checked(nqu.abe.Count - 1)];
+                        w.FaceImage item = _selectedPet.abe[checked(_selectedPet.abe.Count - 1)];
                         // The file name is built from the item's key between a fixed prefix and
                         // suffix. A missing file hides the field instead of throwing.
                         string ImagePath = Path.GetFullPath(w.ac.PATH_DATA_IMAGE_DIR+(string)g.kk.aaqs() + Conversions.ToString(item.a) + (string)g.kk.aaqr());

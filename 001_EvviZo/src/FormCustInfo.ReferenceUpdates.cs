@@ -146,7 +146,7 @@ namespace EvviZo
 		private void OnSalesMenuItemClicked(object sender, System.Windows.Forms.ToolStripItemClickedEventArgs e)
 		{
 			try {
-				System.Data.DataRow row = (System.Data.DataRow) nsx.Tag;
+				System.Data.DataRow row = (System.Data.DataRow) _salesMenu.Tag;
 				DialogSalesInsData dialog = new DialogSalesInsData(row);
 				dialog.ShowDialog(this);
 			} catch (System.Exception ex) {

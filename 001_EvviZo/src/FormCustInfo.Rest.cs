@@ -107,7 +107,7 @@ namespace EvviZo
 		private Label Label5Caption;
 
 		// Designer components (the tooltips and timers belong to it).
-		private System.ComponentModel.IContainer nck;
+		private System.ComponentModel.IContainer components;
 
 		// Tooltips of the search box, the header and the buttons.
 		private ToolTip nqs;
@@ -115,13 +115,13 @@ namespace EvviZo
 		private ToolTip nsw;
 
 		// The customer shown, its pets and the selected pet.
-		private w.CustomerRecord nqt = new w.CustomerRecord();
-		private List<w.PetRecord> nqv = new List<w.PetRecord>();
-		private w.PetRecord nqu = new w.PetRecord();
+		private w.CustomerRecord _customer = new w.CustomerRecord();
+		private List<w.PetRecord> _pets = new List<w.PetRecord>();
+		private w.PetRecord _selectedPet = new w.PetRecord();
 
 		// Grid styles of non-zero amounts in the spec and sales grids.
-		private string nqj = "AmountSpec";
-		private string nqk = "AmountSales";
+		private string _amountSpecStyle = "AmountSpec";
+		private string _amountSalesStyle = "AmountSales";
 
 		// Dialogs kept by the obfuscated accessors of FormCustInfo.Д.
 		private DialogCustRegisterEdit nqm;
@@ -139,7 +139,7 @@ namespace EvviZo
 		private string nrc => Conversions.ToString(global::w.ac.REG_PATH);
 
 		// Master data of the spec list, the buttons hosted in grid cells, the spec and sales rows.
-		private DataTable nre = new DataTable();
+		private DataTable _specTable = new DataTable();
 		private List<FormCustInfo.BtnHostClass> nrf = new List<FormCustInfo.BtnHostClass>();
 		private DataTable nrg = new DataTable();
 		private DataTable nrh = new DataTable();
@@ -152,7 +152,7 @@ namespace EvviZo
 
 		// The spec sheet print setting and its name.
 		private string nry = "";
-		private w.SpecSheetSetting nrz = new w.SpecSheetSetting();
+		private w.SpecSheetSetting _specSheetSetting = new w.SpecSheetSetting();
 
 		// Spec sheet amounts (set before the report fields are filled).
 		private DataTable nsa = new DataTable();
@@ -176,10 +176,10 @@ namespace EvviZo
 		private DataTable nsv;
 
 		// Menu of the sales grid (its Tag holds the clicked sales row).
-		private ContextMenuStrip nsx;
+		private ContextMenuStrip _salesMenu;
 
 		// Pets of the customer as read, and the key-scroll flag of the pet list.
-		private DataTable nta;
+		private DataTable _petTable;
 		private bool ntd;
 
 		// Where the customer/pet dialogs were last placed.
@@ -202,7 +202,7 @@ namespace EvviZo
 			get
 			{
 				CurrentCustInfo info = new CurrentCustInfo();
-				info.karte_no = nqu == null || nqu.aao == null ? "" : nqu.aao;
+				info.karte_no = _selectedPet == null || _selectedPet.aao == null ? "" : _selectedPet.aao;
 				return info;
 			}
 		}
@@ -266,7 +266,7 @@ namespace EvviZo
 		[System.Diagnostics.DebuggerStepThrough()]
 		private void InitializeComponent()
 		{
-			this.nck = new System.ComponentModel.Container();
+			this.components = new System.ComponentModel.Container();
 			this.Label4Caption = new System.Windows.Forms.Label();
 			this.LabelEx7Caption = new LabelEx();
 			this.Diagnosis1Label = new LabelEx();
@@ -379,8 +379,8 @@ namespace EvviZo
 			this.UserDef1TypeNameLabelCtrl = new System.Windows.Forms.Label();
 			this.MemoCustLabelCtrl = new System.Windows.Forms.Label();
 			this.DispDeadCheckBoxCtrl = new System.Windows.Forms.CheckBox();
-			this.CustRegistTimerCtrl = new System.Windows.Forms.Timer(this.nck);
-			this.PetAddTimerCtrl = new System.Windows.Forms.Timer(this.nck);
+			this.CustRegistTimerCtrl = new System.Windows.Forms.Timer(this.components);
+			this.PetAddTimerCtrl = new System.Windows.Forms.Timer(this.components);
 			this.FaceImageNextButtonCtrl = new System.Windows.Forms.Button();
 			this.FaceImagePrevButtonCtrl = new System.Windows.Forms.Button();
 			this.CustomerNoTextBoxCtrl = new System.Windows.Forms.TextBox();
@@ -2019,9 +2019,9 @@ namespace EvviZo
 		{
 			SetToolTip_CustSearch();
 			SetToolTip_HeaderSza();
-			wxn();
-			SpecGrid.Styles.Add(nqj).ForeColor = Color.Red;
-			SalesGrid.Styles.Add(nqk).ForeColor = Color.Red;
+			CreateToolTips();
+			SpecGrid.Styles.Add(_amountSpecStyle).ForeColor = Color.Red;
+			SalesGrid.Styles.Add(_amountSalesStyle).ForeColor = Color.Red;
 			PetListGrid.Cols.Count = 3;
 			PetListGrid.Cols.Fixed = 1;
 			PetListGrid.Rows.Count = 1;
@@ -2054,7 +2054,7 @@ namespace EvviZo
 			m_karte_no_selected = "";
 			if (!string.IsNullOrEmpty(karteNo))
 			{
-				wQ(karteNo);
+				ShowCustomerByKarteNo(karteNo);
 			}
 			else if (!string.IsNullOrEmpty(global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected))
 			{
@@ -2066,23 +2066,23 @@ namespace EvviZo
 		/// <summary>
 		/// カルテ番号の顧客を表示し、そのペットを選択する
 		/// </summary>
-		internal void wQ(string karte_no)
+		internal void ShowCustomerByKarteNo(string karte_no)
 		{
 			if (string.IsNullOrEmpty(karte_no))
 			{
 				return;
 			}
-			F(karte_no.Split('-')[0], karte_no);
+			ShowCustomerAndSelectPet(karte_no.Split('-')[0], karte_no);
 		}
 
 		// 顧客を表示して、カルテ番号のペットを選択する
-		private void F(string customer_no, string karte_no)
+		private void ShowCustomerAndSelectPet(string customer_no, string karte_no)
 		{
 			SetCustDetail(customer_no);
 			SetPetsDetail(customer_no);
-			for (int i = 0; i < nqv.Count; i++)
+			for (int i = 0; i < _pets.Count; i++)
 			{
-				if (Operators.CompareString(nqv[i].aao, karte_no, false) == 0)
+				if (Operators.CompareString(_pets[i].aao, karte_no, false) == 0)
 				{
 					SelectPet(i);
 					break;
@@ -2099,14 +2099,14 @@ namespace EvviZo
 			{
 				return;
 			}
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
-			CustomerNoLabel.Text = nqt.mf;
-			CustNameLabel.Text = FitTextToLabel(nqt.x + "　" + nqt.mh, CustNameLabel);
-			CustNameKanaLabel.Text = nqt.g + " " + nqt.c;
-			PostcodeLabel.Text = nqt.b;
-			Address1Label.Text = nqt.Q;
-			Address2Label.Text = nqt.mi;
-			Tel1Label.Text = nqt.F;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_cust_no_selected = _customer.mf;
+			CustomerNoLabel.Text = _customer.mf;
+			CustNameLabel.Text = FitTextToLabel(_customer.x + "　" + _customer.mh, CustNameLabel);
+			CustNameKanaLabel.Text = _customer.g + " " + _customer.c;
+			PostcodeLabel.Text = _customer.b;
+			Address1Label.Text = _customer.Q;
+			Address2Label.Text = _customer.mi;
+			Tel1Label.Text = _customer.F;
 			WarnNoneCustNoLabel.Visible = false;
 			CustEditButton.Enabled = true;
 			CustDelMovButton.Enabled = true;
@@ -2122,7 +2122,7 @@ namespace EvviZo
 			{
 				using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + "@cust_id" + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1))
 				{
-					adapter.SelectCommand.Parameters.AddWithValue("@cust_id", nqt.w);
+					adapter.SelectCommand.Parameters.AddWithValue("@cust_id", _customer.w);
 					adapter.Fill(nrh);
 				}
 			}
@@ -2135,13 +2135,13 @@ namespace EvviZo
 			FillGrid(SalesGrid, nrh);
 		}
 
-		// 会計の明細一覧（未精算の明細、w7 が読む）
+		// 会計の明細一覧（未精算の明細、LoadSpecTable が読む）
 		private void ShowSpecList(string customer_no)
 		{
 			try
 			{
-				w7(customer_no);
-				nrg = nre;
+				LoadSpecTable(customer_no);
+				nrg = _specTable;
 			}
 			catch (Exception ex)
 			{
@@ -2181,38 +2181,38 @@ namespace EvviZo
 		/// </summary>
 		private void SetPetsDetail(string customer_no)
 		{
-			nqv.Clear();
-			ntf(customer_no, DispDeadCheckBox.Checked);
+			_pets.Clear();
+			LoadPetList(customer_no, DispDeadCheckBox.Checked);
 			PetListGrid.Rows.Count = PetListGrid.Rows.Fixed;
-			foreach (w.PetRecord pet in nqv)
+			foreach (w.PetRecord pet in _pets)
 			{
 				int row = PetListGrid.Rows.Count;
 				PetListGrid.Rows.Count = row + 1;
 				PetListGrid[row, 1] = pet.aao;
 				PetListGrid[row, 2] = pet.c;
 			}
-			PetCountLabel.Text = Conversions.ToString(nqv.Count);
-			NoneAlivePetLabel.Visible = nqv.Count == 0;
-			if (nqv.Count > 0)
+			PetCountLabel.Text = Conversions.ToString(_pets.Count);
+			NoneAlivePetLabel.Visible = _pets.Count == 0;
+			if (_pets.Count > 0)
 			{
 				SelectPet(0);
 			}
 			else
 			{
-				nqu = new w.PetRecord();
+				_selectedPet = new w.PetRecord();
 			}
 		}
 
-		// ペットを選択する（nqv の番号）
+		// ペットを選択する（_pets の番号）
 		private void SelectPet(int index)
 		{
-			nqu = nqv[index];
+			_selectedPet = _pets[index];
 			int row = index + PetListGrid.Rows.Fixed;
 			if (row < PetListGrid.Rows.Count && PetListGrid.Row != row)
 			{
 				PetListGrid.Select(row, PetListGrid.Cols.Fixed);
 			}
-			TabooLabel.Text = nqu.abc ?? "";
+			TabooLabel.Text = _selectedPet.abc ?? "";
 		}
 
 		private void SetPetsDetail(string customer_no, bool selectFirst)
@@ -2223,9 +2223,9 @@ namespace EvviZo
 		// 顧客の表示を空にする
 		private void mLblSearchCusts_Click_1()
 		{
-			nqt = new w.CustomerRecord();
-			nqv.Clear();
-			nqu = new w.PetRecord();
+			_customer = new w.CustomerRecord();
+			_pets.Clear();
+			_selectedPet = new w.PetRecord();
 			PetListGrid.Rows.Count = PetListGrid.Rows.Fixed;
 			CustomerNoLabel.Text = "";
 			CustNameLabel.Text = "";
@@ -2239,7 +2239,7 @@ namespace EvviZo
 		// 顧客詳細のボタンを使えなくする（顧客がいないとき）
 		private void HideAllButtonsCustDetail()
 		{
-			bool hasCustomer = !string.IsNullOrEmpty(nqt.mf);
+			bool hasCustomer = !string.IsNullOrEmpty(_customer.mf);
 			CustEditButton.Enabled = hasCustomer;
 			CustDelMovButton.Enabled = hasCustomer;
 			ReserveRegisterButton.Enabled = hasCustomer;
@@ -2363,9 +2363,9 @@ namespace EvviZo
 		// ペット一覧の行を点滅させる
 		private void FlashLine(int petId, int times)
 		{
-			for (int i = 0; i < nqv.Count; i++)
+			for (int i = 0; i < _pets.Count; i++)
 			{
-				if (nqv[i].w == petId)
+				if (_pets[i].w == petId)
 				{
 					int row = i + PetListGrid.Rows.Fixed;
 					for (int n = 0; n < times * 2; n++)
@@ -2395,7 +2395,7 @@ namespace EvviZo
 		// 顧客の除外：ペットごと除外して、前の顧客を表示する
 		private void ReloadCustsAfterPetExclude(w.CustomerRecord cs, List<w.PetRecord> p)
 		{
-			this.a(cs, p);
+			this.SaveAsTypeAWithMonitored(cs, p);
 			if (global::w.EtcFunction.IsCustEmpty())
 			{
 				wwu();
@@ -2409,7 +2409,7 @@ namespace EvviZo
 			SetPetsDetail(recent);
 		}
 
-		private void a(w.CustomerRecord cs, List<w.PetRecord> p)
+		private void SaveAsTypeAWithMonitored(w.CustomerRecord cs, List<w.PetRecord> p)
 		{
 			List<int> monitored = new List<int>();
 			foreach (w.PetRecord pet in p)
@@ -2431,7 +2431,7 @@ namespace EvviZo
 		}
 
 		// ペットを別の顧客に移す
-		private bool a(w.PetRecord pet, int customerId, string customerName, string karteNo)
+		private bool MovePetToCustomer(w.PetRecord pet, int customerId, string customerName, string karteNo)
 		{
 			w.PetRecord moved = pet.Clone();
 			moved.aam = customerId;
@@ -2442,13 +2442,13 @@ namespace EvviZo
 		}
 
 		// 登録した分割先の顧客のIDを読む
-		private void a(w.CustomerRecord cs)
+		private void ReadCustomerId(w.CustomerRecord cs)
 		{
 			cs.w = GetCustomerId(cs.mf);
 		}
 
 		// ペットがこの顧客のものか（データベースで）
-		private bool a(int petId, int customerId)
+		private bool IsPetOfCustomer(int petId, int customerId)
 		{
 			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
@@ -2462,7 +2462,7 @@ namespace EvviZo
 		}
 
 		// 外部ソフトの情報ファイルの内容
-		private string a(string path, w.PetRecord pet)
+		private string ReadLinkInfoFile(string path, w.PetRecord pet)
 		{
 			if (string.IsNullOrEmpty(path) || !File.Exists(path))
 			{
@@ -2472,21 +2472,21 @@ namespace EvviZo
 		}
 
 		// 外部ソフトの情報をペットの備考へ
-		private void a(w.CustomerRecord target, w.PetRecord options, string info, string proname, string slipno)
+		private void SetLinkInfoToPetNote(w.CustomerRecord target, w.PetRecord options, string info, string proname, string slipno)
 		{
 			options.U = Strings.Trim(info + " " + proname + " " + slipno);
 		}
 
 		// ペット一覧を読み直したペットの顔写真
-		private void a(ref w.PetRecord pet)
+		private void LoadPetFaceImage(ref w.PetRecord pet)
 		{
 			LoadFaceImageRows(ref pet);
 		}
 
 		// 明細書の印刷設定を使う
-		private void a(w.SpecSheetSetting setting)
+		private void UseSpecSheetSetting(w.SpecSheetSetting setting)
 		{
-			nrz = setting;
+			_specSheetSetting = setting;
 		}
 
 		// 新規顧客・ペットの画面が閉じたとき
@@ -2502,12 +2502,12 @@ namespace EvviZo
 
 		private void X(object sender, FormClosingEventArgs e)
 		{
-			SetPetsDetail(nqt.mf);
+			SetPetsDetail(_customer.mf);
 		}
 
 		private void N(object sender, FormClosingEventArgs e)
 		{
-			SetPetsDetail(nqt.mf);
+			SetPetsDetail(_customer.mf);
 		}
 
 		private void A(object sender, FormClosingEventArgs e)
@@ -2516,13 +2516,13 @@ namespace EvviZo
 		}
 
 		// ペット番号の変更（外部連携）
-		private void __n6feef63f8952711d57fe599f(int value)
+		private void OutputPetNoChange(int value)
 		{
-			__n8241649609f88ccd2a0a5b23(value);
+			OutputPepy(value);
 		}
 
 		// 会計の明細一覧を読み直す
-		private void wh(string customer_no)
+		private void ReloadSpecList(string customer_no)
 		{
 			ShowSpecList(customer_no);
 		}
@@ -2530,8 +2530,8 @@ namespace EvviZo
 		// カルテを開く
 		private void tF(object sender, EventArgs e)
 		{
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
-			global::w.EtcFunction.xht(nqu.aao);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = _selectedPet.aao;
+			global::w.EtcFunction.xht(_selectedPet.aao);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			zR(sender, e);
 		}
@@ -2550,7 +2550,7 @@ namespace EvviZo
 			m_karte_no_selected = "";
 			if (!string.IsNullOrEmpty(spec))
 			{
-				wQ(spec);
+				ShowCustomerByKarteNo(spec);
 			}
 		}
 
@@ -2567,7 +2567,7 @@ namespace EvviZo
 			dialog.ShowDialog(this);
 			if (dialog.is_registered)
 			{
-				SetPetsDetail(nqt.mf);
+				SetPetsDetail(_customer.mf);
 				PetAddTimer.Enabled = true;
 			}
 		}
@@ -2596,7 +2596,7 @@ namespace EvviZo
 		{
 			PetAddTimer.Enabled = false;
 			mLblPetAdd_Click();
-			SetPetsDetail(nqt.mf);
+			SetPetsDetail(_customer.mf);
 		}
 
 		// 顧客番号を直接入力する
@@ -2641,12 +2641,12 @@ namespace EvviZo
 
 		private void CustPrevButton_Click(object sender, EventArgs e)
 		{
-			ShowNeighbourCust("MAX", "<", nqt.mf);
+			ShowNeighbourCust("MAX", "<", _customer.mf);
 		}
 
 		private void CustNextButton_Click(object sender, EventArgs e)
 		{
-			ShowNeighbourCust("MIN", ">", nqt.mf);
+			ShowNeighbourCust("MIN", ">", _customer.mf);
 		}
 
 		private void CustBottomButton_Click(object sender, EventArgs e)
@@ -2759,9 +2759,9 @@ namespace EvviZo
 		// 死亡したペットも表示する
 		private void DispDeadCheckBox_CheckedChanged(object sender, EventArgs e)
 		{
-			if (!string.IsNullOrEmpty(nqt.mf))
+			if (!string.IsNullOrEmpty(_customer.mf))
 			{
-				SetPetsDetail(nqt.mf);
+				SetPetsDetail(_customer.mf);
 			}
 		}
 
@@ -2769,10 +2769,10 @@ namespace EvviZo
 		private void PetListGrid_AfterSelChange(object sender, RangeEventArgs e)
 		{
 			int index = PetListGrid.Row - PetListGrid.Rows.Fixed;
-			if (index >= 0 && index < nqv.Count && !ReferenceEquals(nqv[index], nqu))
+			if (index >= 0 && index < _pets.Count && !ReferenceEquals(_pets[index], _selectedPet))
 			{
 				SelectPet(index);
-				FaceImagePanel.Tag = nqu.abe.Count - 1;
+				FaceImagePanel.Tag = _selectedPet.abe.Count - 1;
 				ShowFaceImage();
 			}
 		}
@@ -2805,12 +2805,12 @@ namespace EvviZo
 
 		private void MoveFaceImage(int step)
 		{
-			if (nqu.abe.Count == 0)
+			if (_selectedPet.abe.Count == 0)
 			{
 				return;
 			}
-			int index = FaceImagePanel.Tag is int ? (int)FaceImagePanel.Tag : nqu.abe.Count - 1;
-			index = Math.Max(0, Math.Min(nqu.abe.Count - 1, index + step));
+			int index = FaceImagePanel.Tag is int ? (int)FaceImagePanel.Tag : _selectedPet.abe.Count - 1;
+			index = Math.Max(0, Math.Min(_selectedPet.abe.Count - 1, index + step));
 			FaceImagePanel.Tag = index;
 			ShowFaceImage();
 		}
@@ -2819,11 +2819,11 @@ namespace EvviZo
 		{
 			FaceImagePanel.BackgroundImage = null;
 			ShootDateLabel.Text = "";
-			if (!(FaceImagePanel.Tag is int) || nqu.abe.Count == 0)
+			if (!(FaceImagePanel.Tag is int) || _selectedPet.abe.Count == 0)
 			{
 				return;
 			}
-			w.FaceImage image = nqu.abe[Math.Max(0, Math.Min(nqu.abe.Count - 1, (int)FaceImagePanel.Tag))];
+			w.FaceImage image = _selectedPet.abe[Math.Max(0, Math.Min(_selectedPet.abe.Count - 1, (int)FaceImagePanel.Tag))];
 			string path = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.a) + (string)global::g.kk.aaqr());
 			if (File.Exists(path))
 			{
@@ -2835,7 +2835,7 @@ namespace EvviZo
 
 		private void DelFaceImageButton_Click(object sender, EventArgs e)
 		{
-			if (!(FaceImagePanel.Tag is int) || nqu.abe.Count == 0)
+			if (!(FaceImagePanel.Tag is int) || _selectedPet.abe.Count == 0)
 			{
 				return;
 			}
@@ -2843,8 +2843,8 @@ namespace EvviZo
 			{
 				return;
 			}
-			int index = Math.Max(0, Math.Min(nqu.abe.Count - 1, (int)FaceImagePanel.Tag));
-			w.FaceImage image = nqu.abe[index];
+			int index = Math.Max(0, Math.Min(_selectedPet.abe.Count - 1, (int)FaceImagePanel.Tag));
+			w.FaceImage image = _selectedPet.abe[index];
 			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand command = new SqlCommand("DELETE FROM " + global::w.ac.TBL_FACEIMAGE + " WHERE " + global::g.kk.aaqq() + " = @id", connection);
@@ -2852,8 +2852,8 @@ namespace EvviZo
 				connection.Open();
 				command.ExecuteNonQuery();
 			}
-			nqu.abe.RemoveAt(index);
-			FaceImagePanel.Tag = nqu.abe.Count - 1;
+			_selectedPet.abe.RemoveAt(index);
+			FaceImagePanel.Tag = _selectedPet.abe.Count - 1;
 			ShowFaceImage();
 		}
 
@@ -2871,7 +2871,7 @@ namespace EvviZo
 		// 会計・売上履歴のタブ
 		private void DockingTab_SelectedIndexChanging(object sender, C1.Win.C1Command.SelectedIndexChangingEventArgs e)
 		{
-			e.Cancel = string.IsNullOrEmpty(nqt.mf);
+			e.Cancel = string.IsNullOrEmpty(_customer.mf);
 		}
 
 		private void DockingTab_SelectedIndexChanged(object sender, EventArgs e)
@@ -2906,7 +2906,7 @@ namespace EvviZo
 			int col = grid.Cols.IndexOf((string)global::g.kk.yiw());
 			for (int row = grid.Rows.Fixed; row < grid.Rows.Count; row++)
 			{
-				grid.Rows[row].Visible = !selectedOnly || col < 0 || Operators.CompareString(Conversions.ToString(grid[row, col]), nqu.aao, false) == 0;
+				grid.Rows[row].Visible = !selectedOnly || col < 0 || Operators.CompareString(Conversions.ToString(grid[row, col]), _selectedPet.aao, false) == 0;
 			}
 		}
 
@@ -2947,28 +2947,28 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (nsx == null)
+			if (_salesMenu == null)
 			{
-				nsx = new ContextMenuStrip(nck);
-				nsx.Items.Add("保険情報");
-				nsx.ItemClicked += OnSalesMenuItemClicked;
+				_salesMenu = new ContextMenuStrip(components);
+				_salesMenu.Items.Add("保険情報");
+				_salesMenu.ItemClicked += OnSalesMenuItemClicked;
 			}
-			nsx.Tag = nrh.Rows[row - SalesGrid.Rows.Fixed];
-			nsx.Show(SalesGrid, e.Location);
+			_salesMenu.Tag = nrh.Rows[row - SalesGrid.Rows.Fixed];
+			_salesMenu.Show(SalesGrid, e.Location);
 		}
 
 		// 予約・入院・ポイント・支払方法・明細書の再印刷・明細のコピー
 		private void ReserveRegisterButton_Click(object sender, EventArgs e)
 		{
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = _selectedPet.aao;
 			nuc(sender, e);
 		}
 
 		// 入院・ホテル: the pet's stay is registered on the reception screen, which then shows it.
 		private void HospButton_Click(object sender, EventArgs e)
 		{
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = nqu.aao;
-			if (global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormReceptionEpark.AddHospHotel(nqu.PetId))
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.m_karte_no = _selectedPet.aao;
+			if (global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormReceptionEpark.AddHospHotel(_selectedPet.PetId))
 			{
 				nub(sender, e);
 			}
@@ -3001,7 +3001,7 @@ namespace EvviZo
 		// リライトカードの印刷
 		private void RewriteCardButton_Click(object sender, EventArgs e)
 		{
-			WriteRewriteCard(nqt, nqu, "", "", "");
+			WriteRewriteCard(_customer, _selectedPet, "", "", "");
 		}
 
 		// 画像ソフトの起動

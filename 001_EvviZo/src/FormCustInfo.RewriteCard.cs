@@ -408,7 +408,7 @@ namespace EvviZo
                     {
                         string cardValue = fields[4];
                         global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(cardValue);
-                        global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(cardValue);
+                        global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.ShowCustomerByKarteNo(cardValue);
                     }
                 }
                 catch (System.Exception ex)

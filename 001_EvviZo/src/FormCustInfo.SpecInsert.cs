@@ -94,7 +94,7 @@ namespace EvviZo
                 {
                     connection.Open();
                     var command = connection.CreateCommand();
-                    command.CommandText = (string)global::g.kk.afpz() + global::w.ac.TBL_SPEC + (string)global::g.kk.aaqe() + nqt.mf + (string)global::g.kk.aapp();
+                    command.CommandText = (string)global::g.kk.afpz() + global::w.ac.TBL_SPEC + (string)global::g.kk.aaqe() + _customer.mf + (string)global::g.kk.aapp();
                     var customerTable = new DataTable();
                     customerTable.Load(command.ExecuteReader());
                     foreach (DataRow row in customerTable.Rows)
@@ -115,7 +115,7 @@ namespace EvviZo
                 if (locked)
                 {
                     canEdit = false;
-                    string message = (string)global::g.kk.aikh() + nqt.mf + (string)global::g.kk.algs() + lockUser + (string)global::g.kk.algt() + lockUser + (string)global::g.kk.algu();
+                    string message = (string)global::g.kk.aikh() + _customer.mf + (string)global::g.kk.algs() + lockUser + (string)global::g.kk.algt() + lockUser + (string)global::g.kk.algu();
                     MessageBox.Show(message, (string)global::g.kk.algv(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                 }
                 else

@@ -538,7 +538,7 @@ namespace EvviZo
 		{
 			decimal balance = default(decimal);
 			// salesNo is joined directly into the SQL text, so it must stay an int.
-			using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + nqt.w + (string)global::g.kk.almm() + salesNo + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1))
+			using (SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ypv() + global::w.ac.TBL_SALES + (string)global::g.kk.aaqf() + _customer.w + (string)global::g.kk.almm() + salesNo + (string)global::g.kk.yqa(), global::w.ac.ConnectionString1))
 			{
 				DataTable table;
 				IEnumerator rowEnumerator = null;
@@ -590,8 +590,8 @@ namespace EvviZo
 		internal void ApplyPrintSetting()
 		{
 			// The setting is copied to nry before it is applied through a.
-			nry = this.nrz.qbo;
-			this.a(this.nrz);
+			nry = this._specSheetSetting.qbo;
+			this.UseSpecSheetSetting(this._specSheetSetting);
 		}
 
 		/// <summary>

@@ -104,7 +104,7 @@ namespace EvviZo
                 sb.Append(wrapStart + jouyouDate + wrapEnd);
                 sb.Append(wrapStart + nescomDate + wrapEnd);
                 sb.Append(wrapStart + collectDate + wrapEnd);
-                sb.Append(wrapStart + nqu.B + wrapEnd);
+                sb.Append(wrapStart + _selectedPet.B + wrapEnd);
                 sb.Append(prefix + Conversions.ToString(Conversions.ToInteger(drCust[(string)kk.aleb()])));
                 sb.Append(prefix + Conversions.ToString(Conversions.ToInteger(drCust[(string)kk.alec()])));
                 sb.Append(prefix + Conversions.ToString(Conversions.ToInteger(drCust[(string)kk.aled()])));

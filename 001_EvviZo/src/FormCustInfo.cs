@@ -160,7 +160,7 @@ namespace EvviZo
 
 		private void SetToolTip_CustSearch()
 		{
-			nqs = new ToolTip(nck);
+			nqs = new ToolTip(components);
 			nqs.InitialDelay = 500;
 			nqs.ReshowDelay = 100;
 			nqs.AutoPopDelay = 5000;
@@ -169,7 +169,7 @@ namespace EvviZo
 
 		private void SetToolTip_HeaderSza()
 		{
-			nqw = new ToolTip(nck);
+			nqw = new ToolTip(components);
 			nqw.InitialDelay = 500;
 			nqw.ReshowDelay = 100;
 			nqw.AutoPopDelay = 5000;
@@ -265,11 +265,11 @@ namespace EvviZo
 			m_pos_dialog = dialogCustRegisterEdit.Location;
 			if (dialogCustRegisterEdit.is_registered)
 			{
-				nqt = dialogCustRegisterEdit.bbp;
-				nqt.E = DateAndTime.Now.ToString((string)global::g.kk.zfl());
-				SetReportFileName(nqt);
-				UpdateCustsInfo(nqt);
-				SetCustDetail(nqt.mf);
+				_customer = dialogCustRegisterEdit.bbp;
+				_customer.E = DateAndTime.Now.ToString((string)global::g.kk.zfl());
+				SetReportFileName(_customer);
+				UpdateCustsInfo(_customer);
+				SetCustDetail(_customer.mf);
 				HideAllButtonsCustDetail();
 				Application.DoEvents();
 				global::w.EtcFunction.Sleep(100L);
@@ -288,7 +288,7 @@ namespace EvviZo
 
 		private void mLblPetAdd_Click()
 		{
-			frm_pet_add = new DialogPetRegisterEdit(nqv, nqt, DialogPetRegisterEdit.MODE_ADD, m_pos_dialog, -1);
+			frm_pet_add = new DialogPetRegisterEdit(_pets, _customer, DialogPetRegisterEdit.MODE_ADD, m_pos_dialog, -1);
 			frm_pet_add.ShowDialog(this);
 		}
 
@@ -299,19 +299,19 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (global::w.ClinicSettings.IsUseVitaCR() && global::w.EtcFunction.GetVitaCR_VFile_Sex(nqu.aat) == 0)
+			if (global::w.ClinicSettings.IsUseVitaCR() && global::w.EtcFunction.GetVitaCR_VFile_Sex(_selectedPet.aat) == 0)
 			{
 				MessageBox.Show("ビータ画像データ取り込みをご利用の場合、登録済ペットの[オス/メス]情報の修正はご利用できません。", "ご注意", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 			}
 			else
 			{
-				if (global::w.EtcFunction.ExistsCustNo(nqt.mf))
+				if (global::w.EtcFunction.ExistsCustNo(_customer.mf))
 				{
-					if (!CheckCustsIfNotExistsDB(nqt))
+					if (!CheckCustsIfNotExistsDB(_customer))
 					{
 						MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-						SetCustDetail(nqt.mf);
-						SetPetsDetail(nqt.mf);
+						SetCustDetail(_customer.mf);
+						SetPetsDetail(_customer.mf);
 						return;
 					}
 				}
@@ -326,13 +326,13 @@ namespace EvviZo
 						MDIParentStart_Client_SizeChanged(this, null);
 						return;
 					}
-					string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(nqt.mf);
+					string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(_customer.mf);
 					SetCustDetail(custNo_OlderSameOrNewOne);
 					SetPetsDetail(custNo_OlderSameOrNewOne);
-					My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+					My.MyProject.Forms.MDIParentStart.m_cust_no_selected = _customer.mf;
 					return;
 				}
-				frm_cust_edit = new DialogCustRegisterEdit(nqt);
+				frm_cust_edit = new DialogCustRegisterEdit(_customer);
 				frm_cust_edit.ShowDialog(this);
 			}
 		}
@@ -344,41 +344,41 @@ namespace EvviZo
 			{
 				if (CheckCustsIfNotExistsDB(frm_cust_edit.bbp))
 				{
-					nqt = frm_cust_edit.bbp;
-					nqt.E = DateTime.Now.ToString((string)global::g.kk.zfl());
-					if (!UpdateCustsInfo(nqt))
+					_customer = frm_cust_edit.bbp;
+					_customer.E = DateTime.Now.ToString((string)global::g.kk.zfl());
+					if (!UpdateCustsInfo(_customer))
 					{
 						return;
 					}
-					UpdateSpecTable(nqt);
-					UpdateCustRelatedTables(nqt);
-					SetCustDetail(nqt.mf);
-					SetPetsDetail(nqt.mf);
+					UpdateSpecTable(_customer);
+					UpdateCustRelatedTables(_customer);
+					SetCustDetail(_customer.mf);
+					SetPetsDetail(_customer.mf);
 					RefreshCustList();
 					if (global::w.ClinicSettings.IsUseCustFaceFile() && frm_cust_edit.is_face_edit)
 					{
-						SaveImageToServer(nqu.aao);
+						SaveImageToServer(_selectedPet.aao);
 					}
-					SetCustDetailEditLog(nqt.w);
-					SetPetDetailEditLog(nqu.w);
+					SetCustDetailEditLog(_customer.w);
+					SetPetDetailEditLog(_selectedPet.w);
 					if (global::w.ClinicSettings.IsUseCloudflare())
 					{
-						global::w.EtcFunction.SyncOneCustomer(nqu.aao);
+						global::w.EtcFunction.SyncOneCustomer(_selectedPet.aao);
 					}
-					FlashLine(nqu.w, 2);
+					FlashLine(_selectedPet.w, 2);
 					global::w.EtcFunction.ShowNotice("顧客情報を再読み込みしました。");
 					return;
 				}
-				if (global::w.EtcFunction.ExistsCustNo(nqt.mf))
+				if (global::w.EtcFunction.ExistsCustNo(_customer.mf))
 				{
 					MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-					SetCustDetail(nqt.mf);
-					SetPetsDetail(nqt.mf);
+					SetCustDetail(_customer.mf);
+					SetPetsDetail(_customer.mf);
 				}
 				else
 				{
 					MessageBox.Show("このお客様情報は存在しません。リフレッシュを行います。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-					string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(nqt.mf);
+					string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(_customer.mf);
 					SetCustDetail(custNo_OlderSameOrNewOne);
 					SetPetsDetail(custNo_OlderSameOrNewOne);
 				}
@@ -432,8 +432,8 @@ namespace EvviZo
 					try
 					{
 						SqlCommand sqlCommand = new SqlCommand(text, sqlConnection);
-						sqlCommand.Parameters.AddWithValue("@s", (object)nqt.s ?? "");
-						sqlCommand.Parameters.AddWithValue("@mf", (object)nqt.mf ?? "");
+						sqlCommand.Parameters.AddWithValue("@s", (object)_customer.s ?? "");
+						sqlCommand.Parameters.AddWithValue("@mf", (object)_customer.mf ?? "");
 						sqlConnection.Open();
 						sqlCommand.ExecuteNonQuery();
 						sqlConnection.Close();
@@ -489,13 +489,13 @@ namespace EvviZo
 			{
 				return;
 			}
-			if (global::w.EtcFunction.ExistsCustNo(nqt.mf))
+			if (global::w.EtcFunction.ExistsCustNo(_customer.mf))
 			{
-				if (!CheckCustsIfNotExistsDB(nqt))
+				if (!CheckCustsIfNotExistsDB(_customer))
 				{
 					MessageBox.Show("お客様情報を起動時から更新しました。画面をリフレッシュします。", "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-					SetCustDetail(nqt.mf);
-					SetPetsDetail(nqt.mf);
+					SetCustDetail(_customer.mf);
+					SetPetsDetail(_customer.mf);
 					return;
 				}
 			}
@@ -510,13 +510,13 @@ namespace EvviZo
 					MDIParentStart_Client_SizeChanged(this, null);
 					return;
 				}
-				string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(nqt.mf);
+				string custNo_OlderSameOrNewOne = SetCustNo_OlderSameOrNewOne(_customer.mf);
 				SetCustDetail(custNo_OlderSameOrNewOne);
 				SetPetsDetail(custNo_OlderSameOrNewOne);
-				My.MyProject.Forms.MDIParentStart.m_cust_no_selected = nqt.mf;
+				My.MyProject.Forms.MDIParentStart.m_cust_no_selected = _customer.mf;
 				return;
 			}
-			DialogCustExcludeMove dialogCustExcludeMove = new DialogCustExcludeMove(nqt);
+			DialogCustExcludeMove dialogCustExcludeMove = new DialogCustExcludeMove(_customer);
 			dialogCustExcludeMove.FormClosing += frm_pet_exclude_move_FormClosing;
 			dialogCustExcludeMove.ShowDialog(this);
 		}
@@ -527,13 +527,13 @@ namespace EvviZo
 			if (dialogCustExcludeMove.is_execluded)
 			{
 				dialogCustExcludeMove.Hide();
-				ReloadCustsAfterPetExclude(dialogCustExcludeMove.asu, nqv);
+				ReloadCustsAfterPetExclude(dialogCustExcludeMove.asu, _pets);
 				return;
 			}
 			if (dialogCustExcludeMove.is_moved)
 			{
 				dialogCustExcludeMove.Hide();
-				ReloadCustAfterPetMove(dialogCustExcludeMove.asu, dialogCustExcludeMove.cust_no_movedest, nqv, dialogCustExcludeMove.is_del_face);
+				ReloadCustAfterPetMove(dialogCustExcludeMove.asu, dialogCustExcludeMove.cust_no_movedest, _pets, dialogCustExcludeMove.is_del_face);
 			}
 		}
 

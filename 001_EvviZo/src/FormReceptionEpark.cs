@@ -569,7 +569,7 @@ namespace EvviZo
 				ChangeVisitorStatusById(visitor_id, VisitorStatus.UnderExam);
 			}
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.wl(karte_no);
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.ShowCustomerByKarteNo(karte_no);
 			global::w.EtcFunction.xht(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			FormHidingEventRaise(this, null);
