@@ -1760,7 +1760,7 @@ namespace EvviZo {
         }
         
         private void DialogEkarteSOAPAddEdit_Load(object sender, System.EventArgs e) {
-            this.wcm();
+            this.LoadPhraseCategories();
             this.wct();
             this.wcp();
         }
@@ -1793,7 +1793,7 @@ namespace EvviZo {
         
         private int GetLineCount(string text) {
             this._measureRichTextBox.Text = text;
-            int lineCount = a(this._measureRichTextBox.Handle, DialogEkarteSOAPAddEdit.EM_GETLINECOUNT, 0, 0);
+            int lineCount = SendMessage(this._measureRichTextBox.Handle, DialogEkarteSOAPAddEdit.EM_GETLINECOUNT, 0, 0);
             return lineCount;
         }
         
@@ -1883,8 +1883,8 @@ namespace EvviZo {
             if ((grid.MouseRow < grid.Rows.Fixed)) {
                 return;
             }
-            this.a(grid, this._activeTextBox);
-            this.a(grid, this._activeRichTextBox);
+            this.InsertChosenPhrase(grid, this._activeTextBox);
+            this.InsertChosenPhrase(grid, this._activeRichTextBox);
         }
         
         private void PhraseGrid_Enter(object sender, System.EventArgs e) {
@@ -1950,7 +1950,7 @@ namespace EvviZo {
         }
         
         private void cbbx_efficacy_type_SelectedIndexChanged(object sender, System.EventArgs e) {
-            this.u();
+            this.FillMedicineList();
         }
         
         private void LoadEfficacyList() {
@@ -1965,7 +1965,7 @@ namespace EvviZo {
                     efficacyList.Add(efficacy);
                 }
             }
-            this.a(efficacyList);
+            this.SetEfficacyTypes(efficacyList);
         }
         
         private void LoadEfficacyList(string medicalType) {
@@ -1980,7 +1980,7 @@ namespace EvviZo {
                     efficacyList.Add(efficacy);
                 }
             }
-            this.a(efficacyList);
+            this.SetEfficacyTypes(efficacyList);
         }
         
         private void UndoButton_Paint(object sender, System.Windows.Forms.PaintEventArgs e) {

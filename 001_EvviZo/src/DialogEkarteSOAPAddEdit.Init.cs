@@ -1340,14 +1340,14 @@ namespace EvviZo
 			{
 				cbbx_efficacy_type.SelectedIndex = 0;
 			}
-			u();
+			FillMedicineList();
 		}
 
 		// The medicines whose entries hold the search word.
 		private void xZ(object sender, EventArgs e)
 		{
 			_searchText = tbx_medicine_search.Text.Trim();
-			u();
+			FillMedicineList();
 		}
 
 		// The efficacy kinds of the chosen medical type (all for the first entry).
@@ -1778,7 +1778,7 @@ namespace EvviZo
 
 		// The load steps of the form: phrases (each section's categories listed on its tab, when the
 		// phrase tables were read), medicines, then their efficacy kinds.
-		private void wcm()
+		private void LoadPhraseCategories()
 		{
 			LoadPhraseTables();
 			if (_categoryTable.Columns.Count == 0)
@@ -1821,7 +1821,7 @@ namespace EvviZo
 		}
 
 		// The efficacy kinds offered, the first (all) selected.
-		private void a(List<string> efficacyList)
+		private void SetEfficacyTypes(List<string> efficacyList)
 		{
 			cbbx_efficacy_type.Items.Clear();
 			cbbx_efficacy_type.Items.AddRange(efficacyList.ToArray());
@@ -1835,7 +1835,7 @@ namespace EvviZo
 		/// The medicine list shows the medicines of the chosen efficacy (all for the first entry) that
 		/// hold the search word.
 		/// </summary>
-		private void u()
+		private void FillMedicineList()
 		{
 			if (_medicineTable == null)
 			{
@@ -1862,7 +1862,7 @@ namespace EvviZo
 
 		// The phrase of the chosen row (FillPhraseGrid's third column) goes into the box at its caret;
 		// the box's text before it is kept for its undo button.
-		private void a(C1.Win.C1FlexGrid.C1FlexGrid grid, TextBoxBase box)
+		private void InsertChosenPhrase(C1.Win.C1FlexGrid.C1FlexGrid grid, TextBoxBase box)
 		{
 			if (box == null || grid.Row < grid.Rows.Fixed)
 			{
@@ -1872,7 +1872,7 @@ namespace EvviZo
 		}
 
 		// EM_GETLINECOUNT of the measuring box: its number of lines.
-		private static int a(IntPtr handle, int msg, int wParam, int lParam)
+		private static int SendMessage(IntPtr handle, int msg, int wParam, int lParam)
 		{
 			TextBoxBase box = Control.FromHandle(handle) as TextBoxBase;
 			if (box == null || msg != EM_GETLINECOUNT)

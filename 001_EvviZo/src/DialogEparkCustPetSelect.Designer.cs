@@ -1173,7 +1173,7 @@ namespace EvviZo
 
 		private void tbx_p2_pet_birthday_TextChanged(object sender, EventArgs e)
 		{
-			this.wS();
+			this.ShowPetAge();
 		}
 
 		private bool showDate(TextBox pobjTargetTextBox, string pStrBeforeVal)

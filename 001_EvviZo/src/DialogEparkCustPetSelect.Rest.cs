@@ -157,12 +157,12 @@ namespace EvviZo
 		{
 			if (this.showDate(this.tbx_p2_pet_birthday, this.m_birthday_before))
 			{
-				this.wS();
+				this.ShowPetAge();
 			}
 		}
 
 		// The age box follows the birthday.
-		private void wS()
+		private void ShowPetAge()
 		{
 			DateTime birthday;
 			if (DateTime.TryParse(this.tbx_p2_pet_birthday.Text, out birthday))

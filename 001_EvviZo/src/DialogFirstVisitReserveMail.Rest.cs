@@ -16,7 +16,7 @@ namespace EvviZo {
 		}
 
 		// Load: today's first-visit reservations of the caller's owner.
-		private void wea() {
+		private void LoadTodaysMailList() {
 			this.tbx_date.Text = DateAndTime.Today.ToString("yyyy/MM/dd");
 			if (this.source_row != null && this.source_row.Table.Columns.Count > 0) {
 				this.LoadOwnerData(Conversions.ToString(this.source_row[0]));
@@ -67,7 +67,7 @@ namespace EvviZo {
 		}
 
 		// The mail list: one row a send entry, up to five (send_list), with a sent button.
-		private void c(DataRow[] rows) {
+		private void FillMailGrid(DataRow[] rows) {
 			foreach (SentButton b in this.sent_buttons) {
 				b.Delete();
 			}

@@ -68,7 +68,7 @@ namespace EvviZo {
 		}
 
 		private void DialogFirstVisitReserveMail_Load(object sender, EventArgs e) {
-			this.wea();
+			this.LoadTodaysMailList();
 		}
 
 		private void btn_close_Click(object sender, EventArgs e) {
@@ -115,7 +115,7 @@ namespace EvviZo {
 		/// </summary>
 		private void DrawMailList() {
 			DataRow[] table_rows = this.owner_table.Select((string)kk.axie(), (string)kk.axif());
-			this.c(table_rows);
+			this.FillMailGrid(table_rows);
 		}
 
 		private void c1fg_mail_OwnerDrawCell(object sender, OwnerDrawCellEventArgs e) {

@@ -947,10 +947,10 @@ namespace EvviZo
 		/// <summary>
 		/// Set when the karte is to show the saved record once the dialog has closed.
 		/// </summary>
-		internal bool esj;
+		internal bool ShowSavedRecord;
 
 		// The saved record the karte shows.
-		internal int esk
+		internal int SavedKensaId
 		{
 			get { return kensa_id; }
 		}

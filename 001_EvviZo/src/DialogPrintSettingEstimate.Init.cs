@@ -6,10 +6,10 @@ namespace EvviZo
 {
 	public partial class DialogPrintSettingEstimate
 	{
-		// The designer part (the constructor calls it whv): the controls of DialogPrintSettingEstimate.Designer.cs, laid out
+		// The designer part (InitializeComponent, which the constructor calls): the controls of DialogPrintSettingEstimate.Designer.cs, laid out
 		// as the print setting of the DM screen lays out the same controls (DialogPrintSettingDm.Rest.cs), with the copy
 		// check box and the focus button it adds in the button row.
-		private void whv()
+		private void InitializeComponent()
 		{
 			this.components = new System.ComponentModel.Container();
 			this.pnl_print = new Panel();

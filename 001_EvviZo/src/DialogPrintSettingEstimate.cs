@@ -50,7 +50,7 @@ namespace EvviZo
             sourceName = "";
             _sizeWidth = 0;
             _sizeHeight = 0;
-            this.whv();
+            this.InitializeComponent();
             _estimateDisplay = RefEstimateDisplay;
             _petKarteHeader = RefPetKarteHeader;
             _reportKindRows = StrReportKind;

@@ -742,10 +742,10 @@ namespace EvviZo
                     int rowIndex = form.wum(dialog);
                     if (rowIndex != -1)
                     {
-                        if (dialog.esj)
+                        if (dialog.ShowSavedRecord)
                         {
                             dialog.Visible = false;
-                            form.wwe(rowIndex, dialog.esk);
+                            form.wwe(rowIndex, dialog.SavedKensaId);
                         }
                     }
 

@@ -324,13 +324,13 @@ namespace EvviZo
 		// 印刷: 設定を保存し、選んだ用紙の余白で印刷する (控えも印刷するなら二部)
 		private void ei(object sender, EventArgs e)
 		{
-			SaveRegistryValues(i());
+			SaveRegistryValues(GetSheetRegTarget());
 			PrintDocument document = MakeKarteDocument();
 			document.PrinterSettings.PrinterName = m_printer_name;
 			document.DefaultPageSettings.Landscape = Operators.CompareString(m_landscape, (string)g.kk.abpn(), false) == 0;
 			// 用紙の幅 (twips) いっぱいを中央に、上下 10 mm
 			double width = document.DefaultPageSettings.PaperSize.Width * 0.254d * 56.7d;
-			document.DefaultPageSettings.Margins = GetPrintMargins(i(), document, width, 10d, 10d);
+			document.DefaultPageSettings.Margins = GetPrintMargins(GetSheetRegTarget(), document, width, 10d, 10d);
 			document.PrinterSettings.Copies = (short)(cbx_print_dupe.Checked ? 2 : 1);
 			document.Print();
 			DialogResult = System.Windows.Forms.DialogResult.OK;
@@ -380,7 +380,7 @@ namespace EvviZo
 				m_source_name = page.PaperSource.SourceName;
 			}
 			ShowPrintSetting();
-			SaveRegistryValues(i());
+			SaveRegistryValues(GetSheetRegTarget());
 		}
 
 		// コメントを印刷するときだけ、コメントとその見出しを入力できる
@@ -393,7 +393,7 @@ namespace EvviZo
 		// 用紙の種類を選んだら、その保存済みのプリンタ設定を読む。無ければ既定のプリンタ
 		private void Nu(object sender, EventArgs e)
 		{
-			string target = i();
+			string target = GetSheetRegTarget();
 			m_printer_name = ReadRegistryValues(target, global::w.ac.REG_NAME_PRINTERNAME, new PrinterSettings().PrinterName);
 			m_paper_name = ReadRegistryValues(target, global::w.ac.REG_NAME_PAPERNAME, m_paper_name);
 			string[] size = Strings.Split(ReadRegistryValues(target, global::w.ac.wO, ""), (string)g.kk.zae(), -1, CompareMethod.Binary);
@@ -505,7 +505,7 @@ namespace EvviZo
 		/// <summary>
 		/// The registry target of the sheet type chosen in cbbx_sheettype: the first, second or third sheet.
 		/// </summary>
-		private string i()
+		private string GetSheetRegTarget()
 		{
 			switch (cbbx_sheettype.SelectedIndex)
 			{

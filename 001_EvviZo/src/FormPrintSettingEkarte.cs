@@ -238,7 +238,7 @@ namespace EvviZo
         private void SaveRegistryValues(string tgt_sheet)
         {
             string target;
-            target = i();
+            target = GetSheetRegTarget();
             SaveRegistryValues(target, global::w.ac.REG_NAME_PRINTERNAME, m_printer_name);
             SaveRegistryValues(target, global::w.ac.REG_NAME_PAPERNAME, m_paper_name);
             // Paper size is stored as one value: x, a separator string, then y.
