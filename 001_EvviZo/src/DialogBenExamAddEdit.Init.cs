@@ -428,7 +428,7 @@ namespace EvviZo
 		/// <summary>
 		/// Set when the karte is to show the saved record once the dialog has closed.
 		/// </summary>
-		internal bool ajw;
+		internal bool ShowSavedRecord;
 
 		/// <summary>
 		/// A result can be saved once the exam has a date.

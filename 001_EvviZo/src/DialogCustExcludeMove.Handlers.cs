@@ -6,7 +6,7 @@ namespace EvviZo
     public partial class DialogCustExcludeMove
     {
         /// <summary>対象の顧客</summary>
-        internal w.CustomerRecord asu
+        internal w.CustomerRecord TargetCustomer
         {
             get { return cls_custom; }
         }

@@ -19,7 +19,7 @@ namespace EvviZo
         internal bool is_face_edit;
 
         /// <summary>登録・編集した顧客</summary>
-        internal global::w.CustomerRecord bbp
+        internal global::w.CustomerRecord EditedCustomer
         {
             get
             {

@@ -140,7 +140,7 @@ namespace EvviZo
         {
             this.Load += new EventHandler(this.xL);
             this.vacType = -1;
-            this.vzo();
+            this.InitializeComponent();
             this.pos = pos;
             this.vacType = vac_type;
             this.vac1ChkList = vac1_chk_list;

@@ -5,10 +5,10 @@ using C1.Win.C1FlexGrid;
 
 namespace EvviZo
 {
-	// The vaccine list's controls (vzo, its InitializeComponent) and the handlers of its check list.
+	// The vaccine list's controls (InitializeComponent) and the handlers of its check list.
 	public partial class DialogDmVacMedicList
 	{
-		private void vzo()
+		private void InitializeComponent()
 		{
 			this.Panel1 = new Panel();
 			this.btn_ok = new Button();

@@ -537,7 +537,7 @@ namespace EvviZo
             DialogPsSetName dlg = new DialogPsSetName(set_no, set_name);
             if (dlg.ShowDialog(this) != DialogResult.OK)
                 return;
-            set_name = dlg.gxf;
+            set_name = dlg.PsSetName;
 
             try
             {
@@ -971,7 +971,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    int count = dlg.cxh;
+                    int count = dlg.SpecCount;
                     added = m_EkarteAccount.a(code, m_PetID, count);
                 }
                 RefreshAccount();

@@ -290,7 +290,7 @@ namespace EvviZo
 		}
 
 		// The count the treatment entry reads back (DialogEkarteTreatAndPs.AddSpec) under its short name.
-		internal int cxh
+		internal int SpecCount
 		{
 			get { return spec_count; }
 		}

@@ -309,7 +309,7 @@ namespace EvviZo
         {
             Load += new EventHandler(Q8);
             _row = null;
-            wdt();
+            InitializeComponent();
             _row = row;
         }
 

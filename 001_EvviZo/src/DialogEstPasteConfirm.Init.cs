@@ -12,7 +12,7 @@ namespace EvviZo
 {
 	partial class DialogEstPasteConfirm
 	{
-		private void wdt()
+		private void InitializeComponent()
 		{
 			this.components = new System.ComponentModel.Container();
 			this.Panel1 = new Panel();

@@ -394,7 +394,7 @@ namespace EvviZo
             Load += new EventHandler(Qv);
             Shown += new EventHandler(QG);
             _icon = SystemIcons.Exclamation;
-            wdu();
+            InitializeComponent();
             _karteNo = karte_no;
             _custname = custname;
             _salesTotal = sales_total;

@@ -21,7 +21,7 @@ namespace EvviZo
         }
 
         [System.Diagnostics.DebuggerStepThrough()]
-        private void wdu()
+        private void InitializeComponent()
         {
             this.components = new System.ComponentModel.Container();
             this.Label3 = new System.Windows.Forms.Label();

@@ -850,7 +850,7 @@ namespace EvviZo
 		/// <summary>
 		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
 		/// </summary>
-		internal bool dmz;
+		internal bool OpenCertificate;
 
 		/// <summary>
 		/// New heartworm prevention record for the pet on the given day.

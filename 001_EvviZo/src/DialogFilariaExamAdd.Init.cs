@@ -463,7 +463,7 @@ namespace EvviZo
 		}
 
 		// The name the karte reads for m_fk_dataset.
-		internal DataSet_FilaExam doz
+		internal DataSet_FilaExam FilaExamDataSet
 		{
 			get { return m_fk_dataset; }
 		}
@@ -471,7 +471,7 @@ namespace EvviZo
 		/// <summary>
 		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
 		/// </summary>
-		internal bool dpb;
+		internal bool OpenCertificate;
 
 		// Copies the results into the public fields and m_fk_dataset, which the karte writes from.
 		private void StoreInput()

@@ -974,7 +974,7 @@ namespace EvviZo
 		/// <summary>
 		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
 		/// </summary>
-		internal bool fgt;
+		internal bool OpenCertificate;
 
 		// Builds the controls; the constructors set the title and the exam afterwards.
 		private void wgg()
@@ -983,7 +983,7 @@ namespace EvviZo
 		}
 
 		// A result can be saved once the exam has a date.
-		private bool wgh()
+		private bool HasExamDate()
 		{
 			return Information.IsDate(_nyoKensaDate);
 		}

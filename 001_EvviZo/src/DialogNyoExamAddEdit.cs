@@ -298,7 +298,7 @@ namespace EvviZo {
         private void btn_add_Click(object sender, global::System.EventArgs e) {
             // The dialog stays open when wgh returns false, and is_registered stays false. The
             // caller can therefore treat is_registered as meaning a result was added.
-            if (wgh()) {
+            if (HasExamDate()) {
                 // The flag is set before wgj and Close, so it is already true when the closing
                 // events run.
                 is_registered = true;

@@ -14,9 +14,9 @@ namespace EvviZo
 		}
 
 		// 印刷の種類
-		internal PrintMode gcw;
+		internal PrintMode PrintKind;
 
 		// 発行済みの連番 (印刷後に +1 して保存する)
-		internal int gcy;
+		internal int IssuedNumber;
 	}
 }

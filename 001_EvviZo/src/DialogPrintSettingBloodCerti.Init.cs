@@ -514,7 +514,7 @@ namespace EvviZo
 		}
 
 		// The name the karte reads for m_printerName.
-		internal string gex
+		internal string PrinterName
 		{
 			get { return m_printerName; }
 		}

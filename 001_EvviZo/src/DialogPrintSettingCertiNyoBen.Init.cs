@@ -431,18 +431,8 @@ namespace EvviZo
 			get { return id_index_nyo_ben; }
 		}
 
-		internal int ghc
-		{
-			get { return id_index_nyo_ben; }
-		}
-
 		// The stool exam to print (nyo_ben_type 1).
 		internal int ExamnbenID
-		{
-			get { return id_index_nyo_ben_yosi; }
-		}
-
-		internal int ghd
 		{
 			get { return id_index_nyo_ben_yosi; }
 		}

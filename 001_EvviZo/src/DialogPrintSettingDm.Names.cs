@@ -4,27 +4,27 @@ namespace EvviZo
 	// names: the printer name shown, and paper, orientation, colour and paper source in declaration order.
 	public partial class DialogPrintSettingDm
 	{
-		internal System.Windows.Forms.Label c
+		internal System.Windows.Forms.Label PrinterNameLabel
 		{
 			get { return lbl_prt_name; }
 		}
 
-		internal string gjn
+		internal string PaperName
 		{
 			get { return _paperName; }
 		}
 
-		internal string gjo
+		internal string Landscape
 		{
 			get { return _landscape; }
 		}
 
-		internal string gjp
+		internal string Color
 		{
 			get { return _color; }
 		}
 
-		internal string gjq
+		internal string PaperSource
 		{
 			get { return _sourceName; }
 		}

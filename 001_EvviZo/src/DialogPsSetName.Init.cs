@@ -108,7 +108,7 @@ namespace EvviZo
 		}
 
 		// The set name the treatment entry reads back after OK (DialogEkarteTreatAndPs.SavePsSet) under its short name.
-		internal string gxf
+		internal string PsSetName
 		{
 			get { return m_ps_set_name; }
 		}

@@ -6,13 +6,13 @@ namespace EvviZo
 public partial class DialogRewriteSelectKind
 {
    /// <summary>押されたカードの種類（ボタンの表示名、閉じただけなら空）</summary>
-   internal string him
+   internal string ClickedKind
    {
       get { return sBtnClickedKind; }
    }
 
    /// <summary>カードユニット初期化の結果</summary>
-   internal int hin
+   internal int ButtonIndex
    {
       get { return iButtonIndex; }
    }

@@ -4,17 +4,17 @@ namespace EvviZo
 	// in declaration order: the card update, the self-register update and the card company.
 	public partial class DialogSalesEditPayMethod
 	{
-		internal int ijg
+		internal int UpdateCard
 		{
 			get { return cs_update_card; }
 		}
 
-		internal int ijh
+		internal int UpdateSelfReg
 		{
 			get { return cs_update_selfreg; }
 		}
 
-		internal string iji
+		internal string UpdateCardCorp
 		{
 			get { return cs_update_card_corp; }
 		}

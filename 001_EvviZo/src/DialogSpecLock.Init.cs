@@ -7,7 +7,7 @@ namespace EvviZo
   public partial class DialogSpecLock
   {
     // The name w.EtcFunction uses for m_is_lock_open.
-    internal bool itw
+    internal bool IsLockOpen
     {
       get
       {

@@ -1163,7 +1163,7 @@ namespace EvviZo
 		/// <summary>
 		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
 		/// </summary>
-		internal bool jkq;
+		internal bool OpenCertificate;
 
 		/// <summary>
 		/// New vaccination (or vaccination check) of the pet: the vaccine offered first, the day,

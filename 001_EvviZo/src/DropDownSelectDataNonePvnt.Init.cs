@@ -7,12 +7,12 @@ namespace EvviZo
     public partial class DropDownSelectDataNonePvnt
     {
         // The karte reads the drop-down's choice under its short names (in the fields' declaration order).
-        internal bool jxl => is_today;
-        internal bool jxm => is_setday;
-        internal bool jxn => is_none_date;
+        internal bool IsToday => is_today;
+        internal bool IsSetDay => is_setday;
+        internal bool IsNoneDate => is_none_date;
 
         // The pop-up's controls: "today", "set a day" and "no date" rows.
-        private void jxr()
+        private void InitializeComponent()
         {
             this.components = new System.ComponentModel.Container();
             this.Timer1 = new System.Windows.Forms.Timer(this.components);

@@ -191,7 +191,7 @@ namespace EvviZo
             this._date_name = "";
             // Builds the controls before the start position and name are stored, so the setters
             // above wire the label events during construction.
-            jxr();
+            InitializeComponent();
             _startpos = startpos;
             _date_name = date_name;
         }

@@ -7,7 +7,7 @@ namespace EvviZo
     public partial class DropDownSelectDate
     {
         // The pop-up's controls: "today" and "set a day" rows.
-        private void jyd()
+        private void InitializeComponent()
         {
             this.components = new System.ComponentModel.Container();
             this.Timer1 = new System.Windows.Forms.Timer(this.components);

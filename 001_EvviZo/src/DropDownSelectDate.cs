@@ -181,7 +181,7 @@ namespace EvviZo
             _flag = false;
             // Builds the controls before the start position is stored; the Load handler runs
             // later, when the form is shown.
-            jyd();
+            InitializeComponent();
             _startpos = startpos;
         }
 

@@ -813,7 +813,7 @@ namespace EvviZo
 			internal static void bbyl(FormAccount form, bool is_copies)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
-				dlg.gcw = DialogPrintSettingBillReceipt.PrintMode.Deposit;
+				dlg.PrintKind = DialogPrintSettingBillReceipt.PrintMode.Deposit;
 				form.kyd(dlg);
 			}
 
@@ -827,7 +827,7 @@ namespace EvviZo
 			internal static void υ(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
-				dlg.gcy = form.kyd(sequential_no);
+				dlg.IssuedNumber = form.kyd(sequential_no);
 				form.PrintAccountReceipt(dlg);
 			}
 		}

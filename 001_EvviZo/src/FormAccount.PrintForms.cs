@@ -200,7 +200,7 @@ namespace EvviZo
             this.a(dlg_, report_);
             // The completion notice depends on the mode: deposit first, then the xkq() setting,
             // then the default notice.
-            if (dlg_.gcw == DialogPrintSettingBillReceipt.PrintMode.Deposit)
+            if (dlg_.PrintKind == DialogPrintSettingBillReceipt.PrintMode.Deposit)
             {
                 global::w.EtcFunction.ShowNotice((string)g.kk.arxr());
             }
@@ -458,7 +458,7 @@ namespace EvviZo
                                          + g.kk.arwr()
                                          + DateTime.Today.ToString((string)g.kk.agyd())
                                          + g.kk.arws()
-                                         + Conversions.ToString(dlg_.gcy + 1)
+                                         + Conversions.ToString(dlg_.IssuedNumber + 1)
                                          + g.kk.yqa();
 
                     cmdUP_.ExecuteNonQuery();

@@ -34,7 +34,7 @@ namespace EvviZo
 				DialogSpecLock f = new DialogSpecLock(message);
 				f.ShowDialog(global::EvviZo.My.MyProject.Forms.MDIParentStart);
 				//?????????
-				if ((f.itw))
+				if ((f.IsLockOpen))
 				{
 					using (SqlConnection con = new SqlConnection(ac.ConnectionString1))
 					{

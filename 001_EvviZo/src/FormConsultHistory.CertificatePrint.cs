@@ -397,7 +397,7 @@ namespace EvviZo {
 
             System.Diagnostics.Stopwatch stopwatch = new System.Diagnostics.Stopwatch();
             stopwatch.Start();
-            string printerName = settings.vqy.Text;
+            string printerName = settings.PrinterNameLabel.Text;
             string devModeKey = global::w.ac.wk;
             System.IntPtr devMode = System.IntPtr.Zero;
 
@@ -418,7 +418,7 @@ namespace EvviZo {
                 else
                 {
                     System.Drawing.Printing.PrinterSettings printerSettings = document.DefaultPageSettings.PrinterSettings;
-                    string paperName = settings.puk;
+                    string paperName = settings.PaperName;
                     var paperSizes = new System.Collections.Generic.List<System.Drawing.Printing.PaperSize>();
                     try
                     {
@@ -450,7 +450,7 @@ namespace EvviZo {
                             break;
                         }
                     }
-                    string sourceName = settings.pun;
+                    string sourceName = settings.PaperSource;
                     int sourceStart = 0;
                     int lastSource = checked(printerSettings.PaperSources.Count - 1);
                     int j = sourceStart;
@@ -462,8 +462,8 @@ namespace EvviZo {
                             break;
                         }
                     }
-                    printerSettings.DefaultPageSettings.Landscape = Operators.CompareString(settings.pul, global::g.kk.abpn(), false) == 0;
-                    printerSettings.DefaultPageSettings.Color = Operators.CompareString(settings.pum, global::g.kk.abpn(), false) == 0;
+                    printerSettings.DefaultPageSettings.Landscape = Operators.CompareString(settings.Landscape, global::g.kk.abpn(), false) == 0;
+                    printerSettings.DefaultPageSettings.Color = Operators.CompareString(settings.Color, global::g.kk.abpn(), false) == 0;
                     document.DefaultPageSettings.PrinterSettings = printerSettings;
                     document.PrinterSettings = printerSettings;
                     if ((stopwatch.ElapsedMilliseconds < 3000L))
@@ -510,9 +510,9 @@ namespace EvviZo {
             {
                 this.Cursor = System.Windows.Forms.Cursors.WaitCursor;
                 
-                if ((Operators.CompareString(settings.gex, "", false) != 0))
+                if ((Operators.CompareString(settings.PrinterName, "", false) != 0))
                 {
-                    __nef2d127de37b942baad06145(settings.gex);
+                    __nef2d127de37b942baad06145(settings.PrinterName);
                 }
 
                 var report = this.a(reportPath, settings);
@@ -638,7 +638,7 @@ namespace EvviZo {
                 global::g.kk.aohy(),
                 global::w.ac.TBL_CONSULT_HISTORY,
                 global::g.kk.aohz(),
-                Conversions.ToString(settings.ghd),
+                Conversions.ToString(settings.ExamnbenID),
                 global::g.kk.yqa()
             };
             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(queryParts), global::w.ac.ConnectionString1);
@@ -710,7 +710,7 @@ namespace EvviZo {
                 global::g.kk.aohu(),
                 global::w.ac.TBL_CONSULT_HISTORY,
                 global::g.kk.aohv(),
-                Conversions.ToString(settings.ghc),
+                Conversions.ToString(settings.ExamnnokID),
                 global::g.kk.yqa()
             };
             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(string.Concat(queryParts), global::w.ac.ConnectionString1);

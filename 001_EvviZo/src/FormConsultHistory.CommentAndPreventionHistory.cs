@@ -366,9 +366,9 @@ namespace EvviZo
 		{
 			DropDownSelectDataNonePvnt dropDown = (DropDownSelectDataNonePvnt)sender;
 			System.Drawing.Point location = dropDown.Location;
-			mun = dropDown.jxl;
-			muo = dropDown.jxm;
-			bool isListSelected = dropDown.jxn;
+			mun = dropDown.IsToday;
+			muo = dropDown.IsSetDay;
+			bool isListSelected = dropDown.IsNoneDate;
 			w.EtcFunction.x(dropDown);
 
 			//今日を選択した。
@@ -657,9 +657,9 @@ namespace EvviZo
 		{
 			DropDownSelectDataNonePvnt dropDown = (DropDownSelectDataNonePvnt)sender;
 			System.Drawing.Point location = dropDown.Location;
-			mun = dropDown.jxl;
-			muo = dropDown.jxm;
-			bool isListSelected = dropDown.jxn;
+			mun = dropDown.IsToday;
+			muo = dropDown.IsSetDay;
+			bool isListSelected = dropDown.IsNoneDate;
 			dropDown.Dispose();
 
 			//今日を選択した。

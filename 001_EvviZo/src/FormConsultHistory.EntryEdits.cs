@@ -285,7 +285,7 @@ namespace EvviZo
 				EvviZo.DialogFilariaAddEdit dialogFilariaAddEdit =
 						(EvviZo.DialogFilariaAddEdit) sender;
 				int num = this.a(dialogFilariaAddEdit);
-				bool flag = num != -1 && dialogFilariaAddEdit.dmz;
+				bool flag = num != -1 && dialogFilariaAddEdit.OpenCertificate;
 				if (flag)
 				{
 					dialogFilariaAddEdit.Visible = false;
@@ -637,7 +637,7 @@ namespace EvviZo
 					bool flag2 = num != -1;
 					if (flag2)
 					{
-						bool dpb = dialogFilariaExamAdd.dpb;
+						bool dpb = dialogFilariaExamAdd.OpenCertificate;
 						if (dpb)
 						{
 							dialogFilariaExamAdd.Visible = false;
@@ -759,7 +759,7 @@ namespace EvviZo
 				bool flag = num != -1;
 				if (flag)
 				{
-					bool fgt = dialogNyoExamAddEdit.fgt;
+					bool fgt = dialogNyoExamAddEdit.OpenCertificate;
 					if (fgt)
 					{
 						dialogNyoExamAddEdit.Visible = false;

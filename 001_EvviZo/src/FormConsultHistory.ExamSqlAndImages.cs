@@ -95,7 +95,7 @@ namespace EvviZo
 
 		private string a(DialogFilariaExamAdd _entity, int _dayid)
 		{
-			DataSet_FilaExam doz = _entity.doz;
+			DataSet_FilaExam doz = _entity.FilaExamDataSet;
 			StringBuilder stringBuilder = new StringBuilder();
 			stringBuilder.Append(global::g.kk.zej() + global::w.ac.TBL_FILA_EXAM);
 			stringBuilder.Append(global::g.kk.amty());

@@ -207,7 +207,7 @@ namespace EvviZo
 				p0.ShowPreview(p1);
 				return;
 			}
-			PrintCertificate(p1, p0.gex, p0.m_paperName, p0.m_sourceName, p0.m_landscape, p0.m_color, document => p0.GetPrintMargins(document, p1), p0.cbx_print_dupe.Checked);
+			PrintCertificate(p1, p0.PrinterName, p0.m_paperName, p0.m_sourceName, p0.m_landscape, p0.m_color, document => p0.GetPrintMargins(document, p1), p0.cbx_print_dupe.Checked);
 		}
 
 		/// <summary>

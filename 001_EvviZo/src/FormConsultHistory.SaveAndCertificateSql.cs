@@ -224,7 +224,7 @@ namespace EvviZo
 		private void ShowVaccineCertificate(DialogVaccineAddEdit Obj)
 			{
 				int num = wq(Obj);
-				if (num != -1 && Obj.jkq)
+				if (num != -1 && Obj.OpenCertificate)
 				{
 					Obj.Visible = false;
 					selectedIdList.Clear();

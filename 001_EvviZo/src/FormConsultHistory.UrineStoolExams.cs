@@ -102,7 +102,7 @@ namespace EvviZo
 
 				if (iRowInd != -1)
 				{
-					if (dlg.ajw)
+					if (dlg.ShowSavedRecord)
 					{
 						dlg.Visible = false;
 						displayBenCurrent(iRowInd);

@@ -141,13 +141,13 @@ namespace EvviZo
             {
                 DialogRewriteSelectKind selectDialog = new DialogRewriteSelectKind();
                 selectDialog.ShowDialog(this);
-                deviceName = selectDialog.him;
+                deviceName = selectDialog.ClickedKind;
                 if (Operators.CompareString(deviceName, "", false) == 0)
                 {
                     return;
                 }
 
-                initResult = selectDialog.hin;
+                initResult = selectDialog.ButtonIndex;
             }
             else
             {

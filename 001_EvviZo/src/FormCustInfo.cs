@@ -265,7 +265,7 @@ namespace EvviZo
 			m_pos_dialog = dialogCustRegisterEdit.Location;
 			if (dialogCustRegisterEdit.is_registered)
 			{
-				_customer = dialogCustRegisterEdit.bbp;
+				_customer = dialogCustRegisterEdit.EditedCustomer;
 				_customer.E = DateAndTime.Now.ToString((string)global::g.kk.zfl());
 				SetReportFileName(_customer);
 				UpdateCustsInfo(_customer);
@@ -342,9 +342,9 @@ namespace EvviZo
 			m_pos_dialog = frm_cust_edit.Location;
 			if (frm_cust_edit.is_edit)
 			{
-				if (CheckCustsIfNotExistsDB(frm_cust_edit.bbp))
+				if (CheckCustsIfNotExistsDB(frm_cust_edit.EditedCustomer))
 				{
-					_customer = frm_cust_edit.bbp;
+					_customer = frm_cust_edit.EditedCustomer;
 					_customer.E = DateTime.Now.ToString((string)global::g.kk.zfl());
 					if (!UpdateCustsInfo(_customer))
 					{
@@ -527,13 +527,13 @@ namespace EvviZo
 			if (dialogCustExcludeMove.is_execluded)
 			{
 				dialogCustExcludeMove.Hide();
-				ReloadCustsAfterPetExclude(dialogCustExcludeMove.asu, _pets);
+				ReloadCustsAfterPetExclude(dialogCustExcludeMove.TargetCustomer, _pets);
 				return;
 			}
 			if (dialogCustExcludeMove.is_moved)
 			{
 				dialogCustExcludeMove.Hide();
-				ReloadCustAfterPetMove(dialogCustExcludeMove.asu, dialogCustExcludeMove.cust_no_movedest, _pets, dialogCustExcludeMove.is_del_face);
+				ReloadCustAfterPetMove(dialogCustExcludeMove.TargetCustomer, dialogCustExcludeMove.cust_no_movedest, _pets, dialogCustExcludeMove.is_del_face);
 			}
 		}
 

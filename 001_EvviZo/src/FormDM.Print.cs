@@ -10,7 +10,7 @@ namespace EvviZo
         {
             bool printed = false;
             string settingKey = ac.os;
-            string printerName = setting.c.Text;
+            string printerName = setting.PrinterNameLabel.Text;
             IntPtr devMode = IntPtr.Zero;
             {
                 try
@@ -27,7 +27,7 @@ namespace EvviZo
                     {
                         System.Drawing.Printing.PrinterSettings printerSettings = document.DefaultPageSettings.PrinterSettings;
                         {
-                            string paperName = setting.gjn;
+                            string paperName = setting.PaperName;
                             System.Collections.Generic.List<System.Drawing.Printing.PaperSize> paperSizes = new System.Collections.Generic.List<System.Drawing.Printing.PaperSize>();
                             System.Collections.IEnumerator enumerator = default;
                             try
@@ -58,7 +58,7 @@ namespace EvviZo
                                     break;
                                 }
                             }
-                            string sourceName = setting.gjq;
+                            string sourceName = setting.PaperSource;
                             int sourceFirst = 0;
                             int sourceLast = (printerSettings.PaperSources.Count - 1);
                             int sourceIndex = sourceFirst;
@@ -70,8 +70,8 @@ namespace EvviZo
                                     break;
                                 }
                             }
-                            printerSettings.DefaultPageSettings.Landscape = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(setting.gjo, (string)kk.abpn(), false) == 0);
-                            printerSettings.DefaultPageSettings.Color = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(setting.gjp, (string)kk.abpn(), false) == 0);
+                            printerSettings.DefaultPageSettings.Landscape = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(setting.Landscape, (string)kk.abpn(), false) == 0);
+                            printerSettings.DefaultPageSettings.Color = (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(setting.Color, (string)kk.abpn(), false) == 0);
                             document.DefaultPageSettings.PrinterSettings = printerSettings;
                             document.PrinterSettings = printerSettings;
                         }

@@ -1644,27 +1644,27 @@ namespace EvviZo
 		}
 
 		// The names the karte's print step reads for the chosen printer and page settings.
-		internal Label vqy
+		internal Label PrinterNameLabel
 		{
 			get { return lbl_prt_name; }
 		}
 
-		internal string puk
+		internal string PaperName
 		{
 			get { return paper_name; }
 		}
 
-		internal string pun
+		internal string PaperSource
 		{
 			get { return print_msource; }
 		}
 
-		internal string pul
+		internal string Landscape
 		{
 			get { return print_landscape; }
 		}
 
-		internal string pum
+		internal string Color
 		{
 			get { return print_color; }
 		}

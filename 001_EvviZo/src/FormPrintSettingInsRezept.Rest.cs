@@ -10,7 +10,7 @@ namespace EvviZo
 	public partial class FormPrintSettingInsRezept
 	{
 		// 画面部品の生成
-		private void pxj()
+		private void InitializeComponent()
 		{
 			this.btn_next = new Button();
 			this.btn_cancel = new Button();
@@ -84,7 +84,7 @@ namespace EvviZo
 		}
 
 		// 今回の設定を保存する
-		private void xK()
+		private void SaveCopiesSetting()
 		{
 			global::w.EtcFunction.SetRegistrySetting(s_setting_name, cbx_copies.Name, cbx_copies.Checked.ToString());
 		}

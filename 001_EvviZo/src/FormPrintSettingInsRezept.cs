@@ -16,7 +16,7 @@ namespace EvviZo
         public FormPrintSettingInsRezept()
         {
             Load += new EventHandler(NP);
-            pxj();
+            InitializeComponent();
         }
 
         /// <summary>
@@ -26,7 +26,7 @@ namespace EvviZo
         private void btn_next_Click(object sender, System.EventArgs e)
         {
             Cursor = System.Windows.Forms.Cursors.WaitCursor;
-            xK();
+            SaveCopiesSetting();
             global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormInsRezept.ShowPrintForm();
             Close();
         }

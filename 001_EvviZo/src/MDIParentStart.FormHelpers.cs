@@ -226,7 +226,7 @@ namespace EvviZo
 				}
 				// Saves the splash text so it can be put back once the loop ends. If a row fails,
 				// the text is not restored.
-				string ActivateForm = rju.w.Text;
+				string ActivateForm = rju.ProgressLabel.Text;
 				int index = 0;
 				int num = checked(table.Rows.Count - 1);
 				int index1 = index;
@@ -243,7 +243,7 @@ namespace EvviZo
 					int count = table.Rows.Count;
 					ExtraData[3] = Conversions.ToString(count);
 					ExtraData[4] = kk.ycw();
-					splash.ruk(string.Concat(ExtraData));
+					splash.ShowProgress(string.Concat(ExtraData));
 					DataRow row = table.Rows[index1];
 					// The key is written as a bare number and only the text value is escaped. A
 					// key that does not convert to an integer throws here.
@@ -254,7 +254,7 @@ namespace EvviZo
 					command.ExecuteNonQuery();
 					checked { ++index1; }
 				}
-				rju.ruk(ActivateForm);
+				rju.ShowProgress(ActivateForm);
 			}
 			catch (Exception ex)
 			{

@@ -57,17 +57,17 @@ namespace EvviZo
 		}
 
 		//進捗表示ラベル
-		internal System.Windows.Forms.Label w
+		internal System.Windows.Forms.Label ProgressLabel
 		{
 			get { return lbl_progress; }
 		}
 
 		//進捗メッセージを表示する
-		internal void ruk(string str)
+		internal void ShowProgress(string str)
 		{
 			if (InvokeRequired)
 			{
-				Invoke(new Action<string>(ruk), str);
+				Invoke(new Action<string>(ShowProgress), str);
 				return;
 			}
 			lblProgress_Text(str);
@@ -75,7 +75,7 @@ namespace EvviZo
 
 		internal void SetUpMsg(string str)
 		{
-			ruk(str);
+			ShowProgress(str);
 		}
 
 		//進捗バーを進める

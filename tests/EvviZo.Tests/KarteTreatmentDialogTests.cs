@@ -153,7 +153,7 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("1201 皮下注射", item);
 			Assert.Empty(Messages(seen));
 			Assert.Equal(DialogResult.Yes, dialog.DialogResult);
-			Assert.Equal(3, dialog.cxh);
+			Assert.Equal(3, dialog.SpecCount);
 		}
 
 		// The name asked when the prescription is kept as set 2 (SavePsSet of the treatment dialog): the set's
@@ -175,7 +175,7 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal("セット2", shown);
 			Assert.Empty(Messages(seen));
 			Assert.Equal(DialogResult.OK, dialog.DialogResult);
-			Assert.Equal("咳止め", dialog.gxf);
+			Assert.Equal("咳止め", dialog.PsSetName);
 		}
 
 		// The sets checked are deleted by SavePsSet's statement, up to w.ac; OK waits for a checked set.

@@ -99,8 +99,8 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(Day, shown);
 			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.True(dialog.m_is_regist);
-			Assert.Equal("陰性", dialog.doz.result_mf);
-			Assert.Equal("陽性", dialog.doz.result_antigen);
+			Assert.Equal("陰性", dialog.FilaExamDataSet.result_mf);
+			Assert.Equal("陽性", dialog.FilaExamDataSet.result_antigen);
 		}
 
 		// The flea medicine box lists the flea master; with no medicine there is nothing to add.

@@ -231,7 +231,7 @@ namespace w
                         string @str = Conversions.ToString(dt.Rows[0][(string)global::g.kk.yxr()]);
                         var f2 = new EvviZo.DialogSpecLock(@str);
                         f2.ShowDialog(global::EvviZo.My.MyProject.Forms.MDIParentStart);
-                        if (f2.itw)
+                        if (f2.IsLockOpen)
                         {
                             EtcFunction.a(id);
                             ShowNotice((string)global::g.kk.abok(), global::EvviZo.My.MyProject.Forms.MDIParentStart);

@@ -278,9 +278,9 @@ namespace w {
             EvviZo.DialogSalesEditPayMethod dialog = new EvviZo.DialogSalesEditPayMethod(hwz, hxa, hxb, hwf, hzd);
             if (dialog.ShowDialog(this) == DialogResult.OK)
             {
-                hwd = new decimal(dialog.ijg);
-                hwe = new decimal(dialog.ijh);
-                hwf = dialog.iji;
+                hwd = new decimal(dialog.UpdateCard);
+                hwe = new decimal(dialog.UpdateSelfReg);
+                hwf = dialog.UpdateCardCorp;
                 xZ();
                 xI();
             }
