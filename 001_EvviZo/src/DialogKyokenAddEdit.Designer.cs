@@ -36,12 +36,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euk;
+				return _LabelEx3;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euk = value;
+				_LabelEx3 = value;
 			}
 		}
 
@@ -49,12 +49,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eul;
+				return _lbl_rabies_date;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eul = value;
+				_lbl_rabies_date = value;
 			}
 		}
 
@@ -62,12 +62,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eum;
+				return _LabelEx2;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eum = value;
+				_LabelEx2 = value;
 			}
 		}
 
@@ -75,20 +75,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return eun;
+				return _btn_add;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(btn_additon_Click);
-				if (eun != null)
+				if (_btn_add != null)
 				{
-					eun.Click -= handler;
+					_btn_add.Click -= handler;
 				}
-				eun = value;
-				if (eun != null)
+				_btn_add = value;
+				if (_btn_add != null)
 				{
-					eun.Click += handler;
+					_btn_add.Click += handler;
 				}
 			}
 		}
@@ -97,20 +97,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return euo;
+				return _btn_cancel;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(btn_cancel_Click);
-				if (euo != null)
+				if (_btn_cancel != null)
 				{
-					euo.Click -= handler;
+					_btn_cancel.Click -= handler;
 				}
-				euo = value;
-				if (euo != null)
+				_btn_cancel = value;
+				if (_btn_cancel != null)
 				{
-					euo.Click += handler;
+					_btn_cancel.Click += handler;
 				}
 			}
 		}
@@ -119,12 +119,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eup;
+				return _lbl_kyoken_date_last;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eup = value;
+				_lbl_kyoken_date_last = value;
 			}
 		}
 
@@ -132,12 +132,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euq;
+				return _lbl_kyoken_area_last;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euq = value;
+				_lbl_kyoken_area_last = value;
 			}
 		}
 
@@ -145,12 +145,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eur;
+				return _Panel1;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eur = value;
+				_Panel1 = value;
 			}
 		}
 
@@ -158,12 +158,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eus;
+				return _LabelEx7;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eus = value;
+				_LabelEx7 = value;
 			}
 		}
 
@@ -171,12 +171,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eut;
+				return _lbl_kyoken_no_secondlast;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eut = value;
+				_lbl_kyoken_no_secondlast = value;
 			}
 		}
 
@@ -184,12 +184,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euu;
+				return _LabelEx1;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euu = value;
+				_LabelEx1 = value;
 			}
 		}
 
@@ -197,12 +197,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euv;
+				return _lbl_kyoken_no_last;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euv = value;
+				_lbl_kyoken_no_last = value;
 			}
 		}
 
@@ -210,12 +210,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euw;
+				return _lbl_kyoken_date_secondlast;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euw = value;
+				_lbl_kyoken_date_secondlast = value;
 			}
 		}
 
@@ -223,12 +223,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eux;
+				return _lbl_kyoken_area_secondlast;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eux = value;
+				_lbl_kyoken_area_secondlast = value;
 			}
 		}
 
@@ -236,12 +236,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euy;
+				return _Label2;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euy = value;
+				_Label2 = value;
 			}
 		}
 
@@ -249,12 +249,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return euz;
+				return _Label1;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				euz = value;
+				_Label1 = value;
 			}
 		}
 
@@ -262,12 +262,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eva;
+				return _Label3;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eva = value;
+				_Label3 = value;
 			}
 		}
 
@@ -275,12 +275,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evb;
+				return _LabelEx8;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evb = value;
+				_LabelEx8 = value;
 			}
 		}
 
@@ -288,12 +288,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evc;
+				return _tbx_injection_no;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evc = value;
+				_tbx_injection_no = value;
 			}
 		}
 
@@ -301,12 +301,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evd;
+				return _cbx_new;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evd = value;
+				_cbx_new = value;
 			}
 		}
 
@@ -314,12 +314,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return eve;
+				return _cbx_deputy;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				eve = value;
+				_cbx_deputy = value;
 			}
 		}
 
@@ -327,23 +327,23 @@ namespace EvviZo
 		{
 			get
 			{
-				return evf;
+				return _cbbx_area;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				KeyPressEventHandler handler = new KeyPressEventHandler(cbbx_area_KeyPress);
 				EventHandler handler2 = new EventHandler(cbbx_area_TextChanged);
-				if (evf != null)
+				if (_cbbx_area != null)
 				{
-					evf.KeyPress -= handler;
-					evf.TextChanged -= handler2;
+					_cbbx_area.KeyPress -= handler;
+					_cbbx_area.TextChanged -= handler2;
 				}
-				evf = value;
-				if (evf != null)
+				_cbbx_area = value;
+				if (_cbbx_area != null)
 				{
-					evf.KeyPress += handler;
-					evf.TextChanged += handler2;
+					_cbbx_area.KeyPress += handler;
+					_cbbx_area.TextChanged += handler2;
 				}
 			}
 		}
@@ -352,20 +352,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return evg;
+				return _btn_edit;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(this.btn_edit_Click);
-				if (evg != null)
+				if (_btn_edit != null)
 				{
-					evg.Click -= handler;
+					_btn_edit.Click -= handler;
 				}
-				evg = value;
-				if (evg != null)
+				_btn_edit = value;
+				if (_btn_edit != null)
 				{
-					evg.Click += handler;
+					_btn_edit.Click += handler;
 				}
 			}
 		}
@@ -374,12 +374,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evh;
+				return _lbl_consulte_date;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evh = value;
+				_lbl_consulte_date = value;
 			}
 		}
 
@@ -387,20 +387,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return evi;
+				return _btn_set_consult_date;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(btn_set_consult_date_Click);
-				if (evi != null)
+				if (_btn_set_consult_date != null)
 				{
-					evi.Click -= handler;
+					_btn_set_consult_date.Click -= handler;
 				}
-				evi = value;
-				if (evi != null)
+				_btn_set_consult_date = value;
+				if (_btn_set_consult_date != null)
 				{
-					evi.Click += handler;
+					_btn_set_consult_date.Click += handler;
 				}
 			}
 		}
@@ -409,12 +409,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evj;
+				return _pnl_kyoken_pet_info;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evj = value;
+				_pnl_kyoken_pet_info = value;
 			}
 		}
 
@@ -422,12 +422,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evk;
+				return _tbx_kyoken_features;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evk = value;
+				_tbx_kyoken_features = value;
 			}
 		}
 
@@ -435,12 +435,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evl;
+				return _Label5;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evl = value;
+				_Label5 = value;
 			}
 		}
 
@@ -448,23 +448,23 @@ namespace EvviZo
 		{
 			get
 			{
-				return evm;
+				return _tbx_kyoken_reg_date;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(this.tbx_datetime_Leave);
 				EventHandler handler2 = new EventHandler(this.tbx_datetime_Enter);
-				if (evm != null)
+				if (_tbx_kyoken_reg_date != null)
 				{
-					evm.Leave -= handler;
-					evm.Enter -= handler2;
+					_tbx_kyoken_reg_date.Leave -= handler;
+					_tbx_kyoken_reg_date.Enter -= handler2;
 				}
-				evm = value;
-				if (evm != null)
+				_tbx_kyoken_reg_date = value;
+				if (_tbx_kyoken_reg_date != null)
 				{
-					evm.Leave += handler;
-					evm.Enter += handler2;
+					_tbx_kyoken_reg_date.Leave += handler;
+					_tbx_kyoken_reg_date.Enter += handler2;
 				}
 			}
 		}
@@ -473,20 +473,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return evn;
+				return _btn_kyoken_calendar;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(btn_kyoken_calendar_Click);
-				if (evn != null)
+				if (_btn_kyoken_calendar != null)
 				{
-					evn.Click -= handler;
+					_btn_kyoken_calendar.Click -= handler;
 				}
-				evn = value;
-				if (evn != null)
+				_btn_kyoken_calendar = value;
+				if (_btn_kyoken_calendar != null)
 				{
-					evn.Click += handler;
+					_btn_kyoken_calendar.Click += handler;
 				}
 			}
 		}
@@ -495,20 +495,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return evo;
+				return _tbx_kyoken_no;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(tbx_kyoken_no_TextChanged);
-				if (evo != null)
+				if (_tbx_kyoken_no != null)
 				{
-					evo.TextChanged -= handler;
+					_tbx_kyoken_no.TextChanged -= handler;
 				}
-				evo = value;
-				if (evo != null)
+				_tbx_kyoken_no = value;
+				if (_tbx_kyoken_no != null)
 				{
-					evo.TextChanged += handler;
+					_tbx_kyoken_no.TextChanged += handler;
 				}
 			}
 		}
@@ -517,12 +517,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evp;
+				return _Label43;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evp = value;
+				_Label43 = value;
 			}
 		}
 
@@ -530,12 +530,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evq;
+				return _Label42;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evq = value;
+				_Label42 = value;
 			}
 		}
 
@@ -543,12 +543,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evr;
+				return _GroupBox1;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evr = value;
+				_GroupBox1 = value;
 			}
 		}
 
@@ -556,12 +556,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evs;
+				return _Panel6;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evs = value;
+				_Panel6 = value;
 			}
 		}
 
@@ -569,12 +569,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evt;
+				return _lbl_warn_kyoken_no;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evt = value;
+				_lbl_warn_kyoken_no = value;
 			}
 		}
 
@@ -582,12 +582,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evu;
+				return _lbl_DEBUG;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evu = value;
+				_lbl_DEBUG = value;
 			}
 		}
 
@@ -595,12 +595,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evv;
+				return _Panel2;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evv = value;
+				_Panel2 = value;
 			}
 		}
 
@@ -608,12 +608,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evw;
+				return _Label9;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evw = value;
+				_Label9 = value;
 			}
 		}
 
@@ -621,12 +621,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evx;
+				return _pnl_postpone_info;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evx = value;
+				_pnl_postpone_info = value;
 			}
 		}
 
@@ -634,12 +634,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evy;
+				return _Label7;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evy = value;
+				_Label7 = value;
 			}
 		}
 
@@ -647,12 +647,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return evz;
+				return _Label6;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				evz = value;
+				_Label6 = value;
 			}
 		}
 
@@ -660,20 +660,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewa;
+				return _cbbx_postpone_reason;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				KeyPressEventHandler handler = new KeyPressEventHandler(cbbx_postpone_reason_KeyPress);
-				if (ewa != null)
+				if (_cbbx_postpone_reason != null)
 				{
-					ewa.KeyPress -= handler;
+					_cbbx_postpone_reason.KeyPress -= handler;
 				}
-				ewa = value;
-				if (ewa != null)
+				_cbbx_postpone_reason = value;
+				if (_cbbx_postpone_reason != null)
 				{
-					ewa.KeyPress += handler;
+					_cbbx_postpone_reason.KeyPress += handler;
 				}
 			}
 		}
@@ -682,12 +682,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewb;
+				return _tbx_postpone_range;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewb = value;
+				_tbx_postpone_range = value;
 			}
 		}
 
@@ -695,20 +695,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewc;
+				return _cbx_postpone;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(this.cbx_postpone_CheckedChanged);
-				if (ewc != null)
+				if (_cbx_postpone != null)
 				{
-					ewc.CheckedChanged -= handler;
+					_cbx_postpone.CheckedChanged -= handler;
 				}
-				ewc = value;
-				if (ewc != null)
+				_cbx_postpone = value;
+				if (_cbx_postpone != null)
 				{
-					ewc.CheckedChanged += handler;
+					_cbx_postpone.CheckedChanged += handler;
 				}
 			}
 		}
@@ -717,12 +717,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewd;
+				return _Label4;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewd = value;
+				_Label4 = value;
 			}
 		}
 
@@ -730,12 +730,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewe;
+				return _pnl_kyoken_info;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewe = value;
+				_pnl_kyoken_info = value;
 			}
 		}
 
@@ -743,20 +743,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewf;
+				return _cbx_postpone_fiscal_year;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(this.cbx_postpone_fiscal_year_CheckedChanged);
-				if (ewf != null)
+				if (_cbx_postpone_fiscal_year != null)
 				{
-					ewf.CheckedChanged -= handler;
+					_cbx_postpone_fiscal_year.CheckedChanged -= handler;
 				}
-				ewf = value;
-				if (ewf != null)
+				_cbx_postpone_fiscal_year = value;
+				if (_cbx_postpone_fiscal_year != null)
 				{
-					ewf.CheckedChanged += handler;
+					_cbx_postpone_fiscal_year.CheckedChanged += handler;
 				}
 			}
 		}
@@ -765,12 +765,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewg;
+				return _Label8;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewg = value;
+				_Label8 = value;
 			}
 		}
 
@@ -778,12 +778,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewh;
+				return _tbx_postpone_regist_no;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewh = value;
+				_tbx_postpone_regist_no = value;
 			}
 		}
 
@@ -791,12 +791,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewi;
+				return _Label10;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewi = value;
+				_Label10 = value;
 			}
 		}
 
@@ -804,12 +804,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewj;
+				return _CheckBox1;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewj = value;
+				_CheckBox1 = value;
 			}
 		}
 
@@ -817,12 +817,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewk;
+				return _ComboBox1;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewk = value;
+				_ComboBox1 = value;
 			}
 		}
 
@@ -830,20 +830,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewl;
+				return _cbx_postpone_kyoken_no;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(cbx_postpone_kyoken_no_CheckedChanged);
-				if (ewl != null)
+				if (_cbx_postpone_kyoken_no != null)
 				{
-					ewl.CheckedChanged -= handler;
+					_cbx_postpone_kyoken_no.CheckedChanged -= handler;
 				}
-				ewl = value;
-				if (ewl != null)
+				_cbx_postpone_kyoken_no = value;
+				if (_cbx_postpone_kyoken_no != null)
 				{
-					ewl.CheckedChanged += handler;
+					_cbx_postpone_kyoken_no.CheckedChanged += handler;
 				}
 			}
 		}
@@ -852,12 +852,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewm;
+				return _Label11;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewm = value;
+				_Label11 = value;
 			}
 		}
 
@@ -865,12 +865,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewn;
+				return _cbbx_product_name;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewn = value;
+				_cbbx_product_name = value;
 			}
 		}
 
@@ -878,12 +878,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewo;
+				return _Label12;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewo = value;
+				_Label12 = value;
 			}
 		}
 
@@ -891,12 +891,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewp;
+				return _Label13;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewp = value;
+				_Label13 = value;
 			}
 		}
 
@@ -904,12 +904,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewq;
+				return _cbbx_manufacturer;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewq = value;
+				_cbbx_manufacturer = value;
 			}
 		}
 
@@ -917,12 +917,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewr;
+				return _tbx_lot_no;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewr = value;
+				_tbx_lot_no = value;
 			}
 		}
 
@@ -930,12 +930,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ews;
+				return _Label14;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ews = value;
+				_Label14 = value;
 			}
 		}
 
@@ -943,12 +943,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewt;
+				return _Label15;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewt = value;
+				_Label15 = value;
 			}
 		}
 
@@ -956,12 +956,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewu;
+				return _updown_immune_period;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewu = value;
+				_updown_immune_period = value;
 			}
 		}
 
@@ -969,20 +969,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewv;
+				return _btn_product_name_default;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(btn_product_name_default_Click);
-				if (ewv != null)
+				if (_btn_product_name_default != null)
 				{
-					ewv.Click -= handler;
+					_btn_product_name_default.Click -= handler;
 				}
-				ewv = value;
-				if (ewv != null)
+				_btn_product_name_default = value;
+				if (_btn_product_name_default != null)
 				{
-					ewv.Click += handler;
+					_btn_product_name_default.Click += handler;
 				}
 			}
 		}
@@ -991,20 +991,20 @@ namespace EvviZo
 		{
 			get
 			{
-				return eww;
+				return _btn_manufacturer_default;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
 				EventHandler handler = new EventHandler(btn_manufacturer_default_Click);
-				if (eww != null)
+				if (_btn_manufacturer_default != null)
 				{
-					eww.Click -= handler;
+					_btn_manufacturer_default.Click -= handler;
 				}
-				eww = value;
-				if (eww != null)
+				_btn_manufacturer_default = value;
+				if (_btn_manufacturer_default != null)
 				{
-					eww.Click += handler;
+					_btn_manufacturer_default.Click += handler;
 				}
 			}
 		}
@@ -1013,12 +1013,12 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewx;
+				return _Label17;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewx = value;
+				_Label17 = value;
 			}
 		}
 
@@ -1026,151 +1026,151 @@ namespace EvviZo
 		{
 			get
 			{
-				return ewy;
+				return _Label16;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				ewy = value;
+				_Label16 = value;
 			}
 		}
 
 		private IContainer components = null;
 
 		[AccessedThroughProperty("LabelEx3")]
-		private LabelEx euk;
+		private LabelEx _LabelEx3;
 		[AccessedThroughProperty("lbl_rabies_date")]
-		private Label eul;
+		private Label _lbl_rabies_date;
 		[AccessedThroughProperty("LabelEx2")]
-		private LabelEx eum;
+		private LabelEx _LabelEx2;
 		[AccessedThroughProperty("btn_add")]
-		private Button eun;
+		private Button _btn_add;
 		[AccessedThroughProperty("btn_cancel")]
-		private Button euo;
+		private Button _btn_cancel;
 		[AccessedThroughProperty("lbl_kyoken_date_last")]
-		private LabelEx eup;
+		private LabelEx _lbl_kyoken_date_last;
 		[AccessedThroughProperty("lbl_kyoken_area_last")]
-		private LabelEx euq;
+		private LabelEx _lbl_kyoken_area_last;
 		[AccessedThroughProperty("Panel1")]
-		private Panel eur;
+		private Panel _Panel1;
 		[AccessedThroughProperty("LabelEx7")]
-		private LabelEx eus;
+		private LabelEx _LabelEx7;
 		[AccessedThroughProperty("lbl_kyoken_no_secondlast")]
-		private LabelEx eut;
+		private LabelEx _lbl_kyoken_no_secondlast;
 		[AccessedThroughProperty("LabelEx1")]
-		private LabelEx euu;
+		private LabelEx _LabelEx1;
 		[AccessedThroughProperty("lbl_kyoken_no_last")]
-		private LabelEx euv;
+		private LabelEx _lbl_kyoken_no_last;
 		[AccessedThroughProperty("lbl_kyoken_date_secondlast")]
-		private LabelEx euw;
+		private LabelEx _lbl_kyoken_date_secondlast;
 		[AccessedThroughProperty("lbl_kyoken_area_secondlast")]
-		private LabelEx eux;
+		private LabelEx _lbl_kyoken_area_secondlast;
 		[AccessedThroughProperty("Label2")]
-		private Label euy;
+		private Label _Label2;
 		[AccessedThroughProperty("Label1")]
-		private Label euz;
+		private Label _Label1;
 		[AccessedThroughProperty("Label3")]
-		private Label eva;
+		private Label _Label3;
 		[AccessedThroughProperty("LabelEx8")]
-		private LabelEx evb;
+		private LabelEx _LabelEx8;
 		[AccessedThroughProperty("tbx_injection_no")]
-		private TextBox evc;
+		private TextBox _tbx_injection_no;
 		[AccessedThroughProperty("cbx_new")]
-		private CheckBox evd;
+		private CheckBox _cbx_new;
 		[AccessedThroughProperty("cbx_deputy")]
-		private CheckBox eve;
+		private CheckBox _cbx_deputy;
 		[AccessedThroughProperty("cbbx_area")]
-		private ComboBox evf;
+		private ComboBox _cbbx_area;
 		[AccessedThroughProperty("btn_edit")]
-		private Button evg;
+		private Button _btn_edit;
 		[AccessedThroughProperty("lbl_consulte_date")]
-		private Label evh;
+		private Label _lbl_consulte_date;
 		[AccessedThroughProperty("btn_set_consult_date")]
-		private Button evi;
+		private Button _btn_set_consult_date;
 		[AccessedThroughProperty("pnl_kyoken_pet_info")]
-		private Panel evj;
+		private Panel _pnl_kyoken_pet_info;
 		[AccessedThroughProperty("tbx_kyoken_features")]
-		private TextBox evk;
+		private TextBox _tbx_kyoken_features;
 		[AccessedThroughProperty("Label5")]
-		private Label evl;
+		private Label _Label5;
 		[AccessedThroughProperty("tbx_kyoken_reg_date")]
-		private TextBox evm;
+		private TextBox _tbx_kyoken_reg_date;
 		[AccessedThroughProperty("btn_kyoken_calendar")]
-		private Button evn;
+		private Button _btn_kyoken_calendar;
 		[AccessedThroughProperty("tbx_kyoken_no")]
-		private TextBox evo;
+		private TextBox _tbx_kyoken_no;
 		[AccessedThroughProperty("Label43")]
-		private Label evp;
+		private Label _Label43;
 		[AccessedThroughProperty("Label42")]
-		private Label evq;
+		private Label _Label42;
 		[AccessedThroughProperty("GroupBox1")]
-		private GroupBox evr;
+		private GroupBox _GroupBox1;
 		[AccessedThroughProperty("Panel6")]
-		private Panel evs;
+		private Panel _Panel6;
 		[AccessedThroughProperty("lbl_warn_kyoken_no")]
-		private Label evt;
+		private Label _lbl_warn_kyoken_no;
 		[AccessedThroughProperty("lbl_DEBUG")]
-		private Label evu;
+		private Label _lbl_DEBUG;
 		[AccessedThroughProperty("Panel2")]
-		private Panel evv;
+		private Panel _Panel2;
 		[AccessedThroughProperty("Label9")]
-		private Label evw;
+		private Label _Label9;
 		[AccessedThroughProperty("pnl_postpone_info")]
-		private Panel evx;
+		private Panel _pnl_postpone_info;
 		[AccessedThroughProperty("Label7")]
-		private Label evy;
+		private Label _Label7;
 		[AccessedThroughProperty("Label6")]
-		private Label evz;
+		private Label _Label6;
 		[AccessedThroughProperty("cbbx_postpone_reason")]
-		private ComboBox ewa;
+		private ComboBox _cbbx_postpone_reason;
 		[AccessedThroughProperty("tbx_postpone_range")]
-		private TextBox ewb;
+		private TextBox _tbx_postpone_range;
 		[AccessedThroughProperty("cbx_postpone")]
-		private CheckBox ewc;
+		private CheckBox _cbx_postpone;
 		[AccessedThroughProperty("Label4")]
-		private Label ewd;
+		private Label _Label4;
 		[AccessedThroughProperty("pnl_kyoken_info")]
-		private Panel ewe;
+		private Panel _pnl_kyoken_info;
 		[AccessedThroughProperty("cbx_postpone_fiscal_year")]
-		private CheckBox ewf;
+		private CheckBox _cbx_postpone_fiscal_year;
 		[AccessedThroughProperty("Label8")]
-		private Label ewg;
+		private Label _Label8;
 		[AccessedThroughProperty("tbx_postpone_regist_no")]
-		private TextBox ewh;
+		private TextBox _tbx_postpone_regist_no;
 		[AccessedThroughProperty("Label10")]
-		private Label ewi;
+		private Label _Label10;
 		[AccessedThroughProperty("CheckBox1")]
-		private CheckBox ewj;
+		private CheckBox _CheckBox1;
 		[AccessedThroughProperty("ComboBox1")]
-		private ComboBox ewk;
+		private ComboBox _ComboBox1;
 		[AccessedThroughProperty("cbx_postpone_kyoken_no")]
-		private CheckBox ewl;
+		private CheckBox _cbx_postpone_kyoken_no;
 		[AccessedThroughProperty("Label11")]
-		private Label ewm;
+		private Label _Label11;
 		[AccessedThroughProperty("cbbx_product_name")]
-		private ComboBox ewn;
+		private ComboBox _cbbx_product_name;
 		[AccessedThroughProperty("Label12")]
-		private Label ewo;
+		private Label _Label12;
 		[AccessedThroughProperty("Label13")]
-		private Label ewp;
+		private Label _Label13;
 		[AccessedThroughProperty("cbbx_manufacturer")]
-		private ComboBox ewq;
+		private ComboBox _cbbx_manufacturer;
 		[AccessedThroughProperty("tbx_lot_no")]
-		private TextBox ewr;
+		private TextBox _tbx_lot_no;
 		[AccessedThroughProperty("Label14")]
-		private Label ews;
+		private Label _Label14;
 		[AccessedThroughProperty("Label15")]
-		private Label ewt;
+		private Label _Label15;
 		[AccessedThroughProperty("updown_immune_period")]
-		private NumericUpDown ewu;
+		private NumericUpDown _updown_immune_period;
 		[AccessedThroughProperty("btn_product_name_default")]
-		private Button ewv;
+		private Button _btn_product_name_default;
 		[AccessedThroughProperty("btn_manufacturer_default")]
-		private Button eww;
+		private Button _btn_manufacturer_default;
 		[AccessedThroughProperty("Label17")]
-		private Label ewx;
+		private Label _Label17;
 		[AccessedThroughProperty("Label16")]
-		private Label ewy;
+		private Label _Label16;
 
 		internal int kyokenSakuseiHoho;
 		private int editMode;

@@ -643,7 +643,7 @@ namespace EvviZo
 		private void btn_edit_Click(object sender, EventArgs e)
 		{
 			updateOnlyFlag = true;
-			exb = true;
+			RecordSaved = true;
 			Close();
 		}
 
@@ -737,7 +737,7 @@ namespace EvviZo
 		private void btn_additon_Click(object sender, EventArgs e)
 		{
 			isNewRegistration = true;
-			exb = true;
+			RecordSaved = true;
 			Close();
 		}
 
@@ -764,12 +764,12 @@ namespace EvviZo
 		/// <summary>
 		/// Set once the dialog has saved a rabies record; the karte then reloads the pet's records.
 		/// </summary>
-		internal bool exb;
+		internal bool RecordSaved;
 
 		/// <summary>
 		/// Set when the karte is to open the saved record's certificate once the dialog has closed.
 		/// </summary>
-		internal bool exx;
+		internal bool OpenCertificate;
 
 		/// <summary>
 		/// New rabies vaccination record for the pet on the given day.

@@ -105,7 +105,7 @@ namespace EvviZo
                 frm2.ShowDialog(this);
                 // exb is the dialog's flag that something was saved; only then is the target
                 // reloaded.
-                if (frm2.exb)
+                if (frm2.RecordSaved)
                 {
                     F(mta.w, p_target);
                 }

@@ -456,7 +456,7 @@ namespace EvviZo
 				EvviZo.DialogKyokenAddEdit dialogKyokenAddEdit =
 						(EvviZo.DialogKyokenAddEdit) sender;
 				int num = this.a(dialogKyokenAddEdit);
-				bool flag = num != -1 && dialogKyokenAddEdit.exx;
+				bool flag = num != -1 && dialogKyokenAddEdit.OpenCertificate;
 				if (flag)
 				{
 					dialogKyokenAddEdit.Visible = false;

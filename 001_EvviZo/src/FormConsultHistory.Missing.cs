@@ -86,7 +86,7 @@ namespace EvviZo
 		// KyokenAddEdit_FormClosing: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
 		private int a(EvviZo.DialogKyokenAddEdit p0)
 		{
-			if (!p0.exb)
+			if (!p0.RecordSaved)
 			{
 				return -1;
 			}

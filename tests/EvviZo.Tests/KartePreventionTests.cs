@@ -216,7 +216,7 @@ namespace EvviZo.Tests.Jobs
 
 			Assert.Empty(stops);
 			Assert.DoesNotContain(seen, f => f.GetType().Name == "MessageBoxForm");
-			Assert.False(dialog.exb);
+			Assert.False(dialog.RecordSaved);
 		}
 
 		// A flea record entered on a chosen day goes back to the karte, which saves it on the day's consult

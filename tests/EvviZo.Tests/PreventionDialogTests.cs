@@ -177,7 +177,7 @@ namespace EvviZo.Tests.Jobs
 			Assert.Contains(seen, f => f is DialogDefault);
 			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.Equal(registered, Get<TextBox>(dialog, "tbx_kyoken_reg_date").Text);
-			Assert.True(dialog.exb);
+			Assert.True(dialog.RecordSaved);
 			Assert.Equal("R5-123", dialog.targetKyokenNo);
 			Assert.Equal("R5-123", Get<TextBox>(dialog, "tbx_postpone_regist_no").Text);
 			// The day as the karte writes it (its hidden format) reads as no date here: the year is today's.
