@@ -25,37 +25,37 @@ namespace EvviZo
 		private System.ComponentModel.IContainer components;
 		internal System.Windows.Forms.Label Label1 {
 			get {
-                return rue;
+                return _Label1;
             }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-                rue = value;
+                _Label1 = value;
             }
 		}
 		[System.Runtime.CompilerServices.AccessedThroughProperty("Label1")]
-		private System.Windows.Forms.Label rue;
+		private System.Windows.Forms.Label _Label1;
 		internal System.Windows.Forms.ProgressBar progbar {
 			get {
-                return ruf;
+                return _progbar;
             }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-                ruf = value;
+                _progbar = value;
             }
 		}
 		[System.Runtime.CompilerServices.AccessedThroughProperty("progbar")]
-		private System.Windows.Forms.ProgressBar ruf;
+		private System.Windows.Forms.ProgressBar _progbar;
 		internal System.Windows.Forms.Label lbl_progress {
 			get {
-                return rug;
+                return _lbl_progress;
             }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-                rug = value;
+                _lbl_progress = value;
             }
 		}
 		[System.Runtime.CompilerServices.AccessedThroughProperty("lbl_progress")]
-		private System.Windows.Forms.Label rug;
+		private System.Windows.Forms.Label _lbl_progress;
 
 		#endregion
 	}
