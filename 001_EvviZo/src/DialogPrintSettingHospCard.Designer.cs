@@ -688,7 +688,7 @@ namespace EvviZo
 				if (flag8)
 				{
 					global::w.FaceImage photo = this.petData.abe[checked(this.petData.abe.Count - 1)];
-					string text2 = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)kk.aaqs() + Conversions.ToString(photo.a) + (string)kk.aaqr());
+					string text2 = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)kk.aaqs() + Conversions.ToString(photo.Id) + (string)kk.aaqr());
 					bool flag9 = File.Exists(text2);
 					if (flag9)
 					{

@@ -232,7 +232,7 @@ namespace EvviZo
                 }
                 else
                 {
-                    string qcy = setting.qcy;
+                    string qcy = setting.PaperSize;
                     List<string> list = GetPrinterSettings(qcy);
                     if (list == null)
                     {

@@ -505,7 +505,7 @@ namespace EvviZo
 		{
 			foreach (w.OverlayItem item in mww)
 			{
-				item.wv();
+				item.Redraw();
 			}
 		}
 
@@ -514,7 +514,7 @@ namespace EvviZo
 		{
 			foreach (w.OverlayItem item in mww)
 			{
-				item.bH();
+				item.Release();
 			}
 		}
 
@@ -569,12 +569,12 @@ namespace EvviZo
 				if (mta.abe.Count > 0)
 				{
 					w.FaceImage lastImage = mta.abe[mta.abe.Count - 1];
-					if (System.IO.File.Exists(w.ac.PATH_DATA_IMAGE_DIR + (string)Str.aaqs() + Conversions.ToString(lastImage.a) +
+					if (System.IO.File.Exists(w.ac.PATH_DATA_IMAGE_DIR + (string)Str.aaqs() + Conversions.ToString(lastImage.Id) +
 											  (string)Str.aaqr()))
 					{
 						fields[(string)Str.anbg()].Picture =
 							System.Drawing.Image.FromFile(w.ac.PATH_DATA_IMAGE_DIR + (string)Str.aaqs() +
-														  Conversions.ToString(lastImage.a) +
+														  Conversions.ToString(lastImage.Id) +
 														  (string)Str.aaqr());
 						fields[(string)Str.anbg()].Visible = true;
 					}

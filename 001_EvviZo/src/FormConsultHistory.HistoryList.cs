@@ -468,7 +468,7 @@ namespace EvviZo
 		{
 			if (muh != null)
 			{
-				muh.wv();
+				muh.Redraw();
 			}
 		}
 
@@ -476,7 +476,7 @@ namespace EvviZo
 		{
 			if (muh != null)
 			{
-				muh.bH();
+				muh.Release();
 				muh = null;
 			}
 		}

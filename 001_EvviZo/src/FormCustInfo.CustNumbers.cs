@@ -154,7 +154,7 @@ namespace EvviZo
                         {
                             break;
                         }
-                        string imagePath = global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.a) + (string)global::g.kk.aaqr();
+                        string imagePath = global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.Id) + (string)global::g.kk.aaqr();
                         try
                         {
                             if (File.Exists(imagePath))

@@ -172,12 +172,12 @@ namespace EvviZo
                     // failure stops the loop, and rows added before it stay in the list.
                     w.FaceImage imageRow = new w.FaceImage
                     {
-                        a = Conversions.ToInteger(dataRow[(string)kk.aaqq()]),
-                        mx = Conversions.ToInteger(dataRow[(string)kk.yha()]),
-                        my = dataRow[(string)kk.yhm()].ToString(),
-                        mz = Conversions.ToInteger(dataRow[(string)kk.adtr()]),
-                        na = dataRow[(string)kk.adts()].ToString(),
-                        nb = (Information.IsDBNull(dataRow[(string)kk.adtt()]) ? "" : dataRow[(string)kk.adtt()].ToString())
+                        Id = Conversions.ToInteger(dataRow[(string)kk.aaqq()]),
+                        PetId = Conversions.ToInteger(dataRow[(string)kk.yha()]),
+                        KarteNo = dataRow[(string)kk.yhm()].ToString(),
+                        Seq = Conversions.ToInteger(dataRow[(string)kk.adtr()]),
+                        Timestamp = dataRow[(string)kk.adts()].ToString(),
+                        ImageText = (Information.IsDBNull(dataRow[(string)kk.adtt()]) ? "" : dataRow[(string)kk.adtt()].ToString())
                     };
 
                     // The change to abe is visible to the caller because faceImage is passed by

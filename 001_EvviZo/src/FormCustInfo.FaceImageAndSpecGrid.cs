@@ -64,12 +64,12 @@ namespace EvviZo
                         connection.Open();
                         newId = Conversions.ToInteger(command.ExecuteScalar());
                         faceImage = new global::w.FaceImage();
-                        faceImage.a = newId;
-                        faceImage.mz = sequence;
-                        faceImage.my = this._selectedPet.aao;
-                        faceImage.mx = this._selectedPet.w;
-                        faceImage.na = timestamp;
-                        faceImage.nb = imageText;
+                        faceImage.Id = newId;
+                        faceImage.Seq = sequence;
+                        faceImage.KarteNo = this._selectedPet.aao;
+                        faceImage.PetId = this._selectedPet.w;
+                        faceImage.Timestamp = timestamp;
+                        faceImage.ImageText = imageText;
                         this._selectedPet.abe.Add(faceImage);
                         connection.Close();
                     }
@@ -138,10 +138,10 @@ namespace EvviZo
                     }
                     for (int i = 0; i < this._selectedPet.abe.Count; i++)
                     {
-                        if (this._selectedPet.abe[i].a == imageId)
+                        if (this._selectedPet.abe[i].Id == imageId)
                         {
-                            this._selectedPet.abe[i].na = timestamp;
-                            this._selectedPet.abe[i].nb = imageText;
+                            this._selectedPet.abe[i].Timestamp = timestamp;
+                            this._selectedPet.abe[i].ImageText = imageText;
                             break;
                         }
                     }

@@ -867,12 +867,12 @@ namespace EvviZo
 
                     // 画像管理モジュールの更新
                     fe_face = new w.FaceImage();
-                    fe_face.a = int_No;
-                    fe_face.mz = int_ctn;
-                    fe_face.my = _selectedPet.aao;
-                    fe_face.mx = _selectedPet.w;
-                    fe_face.na = str_today;
-                    fe_face.nb = str_time;
+                    fe_face.Id = int_No;
+                    fe_face.Seq = int_ctn;
+                    fe_face.KarteNo = _selectedPet.aao;
+                    fe_face.PetId = _selectedPet.w;
+                    fe_face.Timestamp = str_today;
+                    fe_face.ImageText = str_time;
                     _selectedPet.abe.Add(fe_face);
 
                     cn.Close();

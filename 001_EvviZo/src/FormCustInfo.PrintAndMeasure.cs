@@ -244,7 +244,7 @@ namespace EvviZo
                         w.FaceImage item = _selectedPet.abe[checked(_selectedPet.abe.Count - 1)];
                         // The file name is built from the item's key between a fixed prefix and
                         // suffix. A missing file hides the field instead of throwing.
-                        string ImagePath = Path.GetFullPath(w.ac.PATH_DATA_IMAGE_DIR+(string)g.kk.aaqs() + Conversions.ToString(item.a) + (string)g.kk.aaqr());
+                        string ImagePath = Path.GetFullPath(w.ac.PATH_DATA_IMAGE_DIR+(string)g.kk.aaqs() + Conversions.ToString(item.Id) + (string)g.kk.aaqr());
                         if (File.Exists(ImagePath))
                         {
                             sect.Fields[(string)g.kk.allk()].Visible = true;

@@ -2824,13 +2824,13 @@ namespace EvviZo
 				return;
 			}
 			w.FaceImage image = _selectedPet.abe[Math.Max(0, Math.Min(_selectedPet.abe.Count - 1, (int)FaceImagePanel.Tag))];
-			string path = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.a) + (string)global::g.kk.aaqr());
+			string path = Path.GetFullPath(global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.Id) + (string)global::g.kk.aaqr());
 			if (File.Exists(path))
 			{
 				FaceImagePanel.BackgroundImage = global::w.EtcFunction.CreateImage(path);
 				FaceImagePanel.BackgroundImageLayout = ImageLayout.Zoom;
 			}
-			ShootDateLabel.Text = image.na;
+			ShootDateLabel.Text = image.Timestamp;
 		}
 
 		private void DelFaceImageButton_Click(object sender, EventArgs e)
@@ -2848,7 +2848,7 @@ namespace EvviZo
 			using (SqlConnection connection = new SqlConnection(global::w.ac.ConnectionString1))
 			{
 				SqlCommand command = new SqlCommand("DELETE FROM " + global::w.ac.TBL_FACEIMAGE + " WHERE " + global::g.kk.aaqq() + " = @id", connection);
-				command.Parameters.AddWithValue("@id", image.a);
+				command.Parameters.AddWithValue("@id", image.Id);
 				connection.Open();
 				command.ExecuteNonQuery();
 			}

@@ -60,31 +60,31 @@ namespace EvviZo
 				}
 			}
 			fields[(string)global::g.kk.alnm()].Text = titleText;
-			if (setting.qda)
+			if (setting.ShowExtraText)
 			{
 				fields[(string)global::g.kk.alme()].Visible = true;
-				fields[(string)global::g.kk.alme()].Value = setting.qdb;
+				fields[(string)global::g.kk.alme()].Value = setting.ExtraText;
 			}
 			else
 			{
 				fields[(string)global::g.kk.alme()].Visible = false;
 			}
 			// The value is assigned even when the field is hidden, so it always carries
-			// setting.qdb.
-			fields[(string)global::g.kk.alme()].Value = setting.qdb;
+			// setting.ExtraText.
+			fields[(string)global::g.kk.alme()].Value = setting.ExtraText;
 			DateTime printDate = default(DateTime);
-			if (setting.qdc)
+			if (setting.ShowDate)
 			{
 				fields[(string)global::g.kk.almf()].Visible = true;
-				// The date is inserted only when setting.x parses as a date. Otherwise the two
+				// The date is inserted only when setting.Date parses as a date. Otherwise the two
 				// texts are joined without it.
-				if (DateTime.TryParse(setting.x, out printDate))
+				if (DateTime.TryParse(setting.Date, out printDate))
 				{
-					fields[(string)global::g.kk.almf()].Value = setting.g + (string)global::g.kk.yly() + printDate.ToString((string)global::g.kk.abgt()) + (string)global::g.kk.xtr() + setting.c;
+					fields[(string)global::g.kk.almf()].Value = setting.DateTextBefore + (string)global::g.kk.yly() + printDate.ToString((string)global::g.kk.abgt()) + (string)global::g.kk.xtr() + setting.DateTextAfter;
 				}
 				else
 				{
-					fields[(string)global::g.kk.almf()].Value = setting.g + (string)global::g.kk.yly() + setting.c;
+					fields[(string)global::g.kk.almf()].Value = setting.DateTextBefore + (string)global::g.kk.yly() + setting.DateTextAfter;
 				}
 			}
 			else
@@ -170,7 +170,7 @@ namespace EvviZo
 			// lose neither pair.
 			if (!Conversions.ToBoolean(nsa.Rows[0][(string)global::g.kk.yhd()]))
 			{
-				string paperSize = setting.qcy;
+				string paperSize = setting.PaperSize;
 				if (Operators.CompareString(paperSize, global::w.ac.A4PORT, false) == 0)
 				{
 					fields[(string)global::g.kk.alnp()].Visible = false;
@@ -257,7 +257,7 @@ namespace EvviZo
 				case 2:
 					{
 						fields[(string)global::g.kk.alnv()].Value = nsl.ToString((string)global::g.kk.yie());
-						if (Operators.CompareString(setting.qcy, global::w.ac.A4PORT, false) == 0)
+						if (Operators.CompareString(setting.PaperSize, global::w.ac.A4PORT, false) == 0)
 						{
 							// A4 uses taller fields than the other paper sizes. The value fields
 							// are kept 40 twips shorter than their frames.
@@ -290,7 +290,7 @@ namespace EvviZo
 				case 3:
 					{
 						fields[(string)global::g.kk.alnv()].Value = nsl.ToString((string)global::g.kk.yie());
-						if (Operators.CompareString(setting.qcy, global::w.ac.A4PORT, false) == 0)
+						if (Operators.CompareString(setting.PaperSize, global::w.ac.A4PORT, false) == 0)
 						{
 							fields[(string)global::g.kk.alof()].Height = 800d;
 							fields[(string)global::g.kk.alog()].Height = 800d;
@@ -322,8 +322,8 @@ namespace EvviZo
 					}
 			}
 			fields[(string)global::g.kk.alok()].Text = "";
-			string remarks1 = setting.qcz;
-			string remarks2 = setting.F;
+			string remarks1 = setting.Remarks1;
+			string remarks2 = setting.Remarks2;
 			// The first remark gets its prefix only when it is not empty. The separator is added
 			// only when both remarks are present, so a lone second remark starts without a leading
 			// separator.
@@ -590,7 +590,7 @@ namespace EvviZo
 		internal void ApplyPrintSetting()
 		{
 			// The setting is copied to nry before it is applied through a.
-			nry = this._specSheetSetting.qbo;
+			nry = this._specSheetSetting.Name;
 			this.UseSpecSheetSetting(this._specSheetSetting);
 		}
 

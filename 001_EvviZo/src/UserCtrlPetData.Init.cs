@@ -36,7 +36,7 @@ namespace EvviZo
         /// Points the Word and Excel buttons at the pet's document files (the first suffix found of
         /// each pair); a button without a file stays disabled.
         /// </summary>
-        private void r(global::System.Data.DataRow d)
+        private void SetDocumentButtons(global::System.Data.DataRow d)
         {
             string id = Conversions.ToString(d[(string)g.kk.yha()]);
             string word = FindDocument(id, (string)g.kk.ykf(), (string)g.kk.ykg());

@@ -188,7 +188,7 @@ namespace EvviZo
         /// Moves the child controls and resizes the pet-name label to match DrawFrameLarge. This
         /// must run after Load, because SetupLayout restores the normal label font and size there.
         /// </summary>
-        internal void F()
+        internal void ApplyLargeLayout()
         {
             rtText.Location = new System.Drawing.Point(120, 406);
             rtText.Size = new System.Drawing.Size(256, 133);
@@ -204,7 +204,7 @@ namespace EvviZo
             lblPetName.Size = new System.Drawing.Size(255, 23);
         }
 
-        internal void v(global::System.Data.DataRow d)
+        internal void LoadData(global::System.Data.DataRow d)
         {
             try
             {
@@ -235,7 +235,7 @@ namespace EvviZo
                 // displayed values from this field.
                 this.dr = d;
                 DisplayRemarks(this.dr);
-                r(this.dr);
+                SetDocumentButtons(this.dr);
                 // Errors in any step are swallowed, so a failure in one part leaves the earlier
                 // parts shown and skips the later ones.
                 DisplayDiscountSticker(this.dr);
@@ -247,7 +247,7 @@ namespace EvviZo
             }
         }   // DisplayData
 
-        internal void hL()
+        internal void ClearData()
         {
             try
             {
@@ -1581,7 +1581,7 @@ namespace EvviZo
         /// <summary>
         /// Hides both document buttons. Nothing in this file shows them again.
         /// </summary>
-        internal void hB()
+        internal void HideDocumentButtons()
         {
             pbxStartGK.Visible = false;
             pbxStartXL.Visible = false;

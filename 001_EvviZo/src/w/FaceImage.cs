@@ -3,16 +3,16 @@ using System;
 namespace w
 {
     /// <summary>
-    /// One face image of a pet (a row of the face-image table): a = image id, mx = pet id,
-    /// my = karte no, mz = sequence, na = date, nb = time/text. Listed in w.PetRecord.abe.
+    /// One face image of a pet (a row of the face-image table), with its date (Timestamp) and
+    /// time/text (ImageText). Listed in w.PetRecord.abe.
     /// </summary>
     internal class FaceImage
     {
-        internal int a;
-        internal int mx;
-        internal string my = "";
-        internal int mz;
-        internal string na = "";
-        internal string nb = "";
+        internal int Id;
+        internal int PetId;
+        internal string KarteNo = "";
+        internal int Seq;
+        internal string Timestamp = "";
+        internal string ImageText = "";
     }
 }
