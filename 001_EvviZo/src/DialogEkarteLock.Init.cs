@@ -246,11 +246,5 @@ namespace EvviZo
 		{
 			btn_dummy.Focus();
 		}
-
-		// The name the karte reads for Unlocked.
-		internal bool but
-		{
-			get { return Unlocked; }
-		}
 	}
 }

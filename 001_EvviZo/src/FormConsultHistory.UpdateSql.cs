@@ -157,7 +157,7 @@ namespace EvviZo
 						{
 							DialogEkarteLock dialogEkarteLock = new DialogEkarteLock(fac, this.mta.c);
 							dialogEkarteLock.ShowDialog(this);
-							if (dialogEkarteLock.but)
+							if (dialogEkarteLock.Unlocked)
 							{
 								global::w.EtcFunction.xgd(Ident, pid, orgCid);
 								flag2 = global::w.EtcFunction.w(Ident, pid, orgCid);
