@@ -736,7 +736,7 @@ namespace EvviZo
 			internal static void ShowPrintForm_Receipt_Deposit_Withdrawal(FormAccount form, bool is_copies)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
-				dlg.gcw = DialogPrintSettingBillReceipt.PrintMode.Deposit;
+				dlg.PrintKind = DialogPrintSettingBillReceipt.PrintMode.Deposit;
 				form.kyd(dlg);
 			}
 
@@ -750,7 +750,7 @@ namespace EvviZo
 			internal static void ShowPrintForm_Receipt_Normal(FormAccount form, bool is_copies, string receipt_no, string sequential_no, string proviso)
 			{
 				DialogPrintSettingBillReceipt dlg = new DialogPrintSettingBillReceipt();
-				dlg.gcy = form.ToInteger(sequential_no);
+				dlg.IssuedNumber = form.ToInteger(sequential_no);
 				form.PrintAccountReceipt(dlg);
 			}
 		}

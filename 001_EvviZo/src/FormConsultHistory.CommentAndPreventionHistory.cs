@@ -366,9 +366,9 @@ namespace EvviZo
 		{
 			DropDownSelectDataNonePvnt dropDown = (DropDownSelectDataNonePvnt)sender;
 			System.Drawing.Point location = dropDown.Location;
-			IsNewToday = dropDown.jxl;
-			IsNewSetDay = dropDown.jxm;
-			bool isListSelected = dropDown.jxn;
+			IsNewToday = dropDown.IsToday;
+			IsNewSetDay = dropDown.IsSetDay;
+			bool isListSelected = dropDown.IsNoneDate;
 			w.EtcFunction.ReleaseDialog(dropDown);
 
 			//今日を選択した。
@@ -657,9 +657,9 @@ namespace EvviZo
 		{
 			DropDownSelectDataNonePvnt dropDown = (DropDownSelectDataNonePvnt)sender;
 			System.Drawing.Point location = dropDown.Location;
-			IsNewToday = dropDown.jxl;
-			IsNewSetDay = dropDown.jxm;
-			bool isListSelected = dropDown.jxn;
+			IsNewToday = dropDown.IsToday;
+			IsNewSetDay = dropDown.IsSetDay;
+			bool isListSelected = dropDown.IsNoneDate;
 			dropDown.Dispose();
 
 			//今日を選択した。

@@ -742,7 +742,7 @@ namespace EvviZo
                     int rowIndex = form.SaveBloodExamEntry(dialog);
                     if (rowIndex != -1)
                     {
-                        if (dialog.esj)
+                        if (dialog.ShowSavedRecord)
                         {
                             dialog.Visible = false;
                             form.OpenBloodExamCertificateSetting(rowIndex);

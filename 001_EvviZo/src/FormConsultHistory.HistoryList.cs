@@ -468,7 +468,7 @@ namespace EvviZo
 		{
 			if (Overlay != null)
 			{
-				Overlay.wv();
+				Overlay.Redraw();
 			}
 		}
 
@@ -476,7 +476,7 @@ namespace EvviZo
 		{
 			if (Overlay != null)
 			{
-				Overlay.bH();
+				Overlay.Release();
 				Overlay = null;
 			}
 		}

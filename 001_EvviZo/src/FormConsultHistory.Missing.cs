@@ -80,7 +80,7 @@ namespace EvviZo
 		// KyokenAddEdit_FormClosing: a rabies entry closed without saving (exb) saved nothing (-1); no piece writes a saved one
 		private int SaveKyokenEntry(EvviZo.DialogKyokenAddEdit p0)
 		{
-			if (!p0.exb)
+			if (!p0.RecordSaved)
 			{
 				return -1;
 			}
@@ -194,7 +194,7 @@ namespace EvviZo
 				p0.ShowPreview(p1);
 				return;
 			}
-			PrintCertificate(p1, p0.gex, p0.m_paperName, p0.m_sourceName, p0.m_landscape, p0.m_color, document => p0.GetPrintMargins(document, p1), p0.cbx_print_dupe.Checked);
+			PrintCertificate(p1, p0.PrinterName, p0.m_paperName, p0.m_sourceName, p0.m_landscape, p0.m_color, document => p0.GetPrintMargins(document, p1), p0.cbx_print_dupe.Checked);
 		}
 
 		/// <summary>

@@ -15,7 +15,7 @@ namespace EvviZo
         {
             string updatedAt = DateAndTime.Now.ToString((string)global::g.kk.zfl());
             int sourceCustId = sourceCustomer.w;
-            string customerName = nqt.mf;
+            string customerName = _customer.mf;
             var oldPetCodes = new Dictionary<int, string>();
             for (int i = 0; i < pets.Count; i++)
             {
@@ -154,7 +154,7 @@ namespace EvviZo
                         {
                             break;
                         }
-                        string imagePath = global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.a) + (string)global::g.kk.aaqr();
+                        string imagePath = global::w.ac.PATH_DATA_IMAGE_DIR + (string)global::g.kk.aaqs() + Conversions.ToString(image.Id) + (string)global::g.kk.aaqr();
                         try
                         {
                             if (File.Exists(imagePath))

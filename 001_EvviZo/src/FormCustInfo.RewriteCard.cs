@@ -141,13 +141,13 @@ namespace EvviZo
             {
                 DialogRewriteSelectKind selectDialog = new DialogRewriteSelectKind();
                 selectDialog.ShowDialog(this);
-                deviceName = selectDialog.him;
+                deviceName = selectDialog.ClickedKind;
                 if (Operators.CompareString(deviceName, "", false) == 0)
                 {
                     return;
                 }
 
-                initResult = selectDialog.hin;
+                initResult = selectDialog.ButtonIndex;
             }
             else
             {
@@ -408,7 +408,7 @@ namespace EvviZo
                     {
                         string cardValue = fields[4];
                         global::EvviZo.My.MyProject.Forms.MDIParentStart.SelectKarte(cardValue);
-                        global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(cardValue);
+                        global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.ShowCustomerByKarteNo(cardValue);
                     }
                 }
                 catch (System.Exception ex)

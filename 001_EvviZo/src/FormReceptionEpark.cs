@@ -569,7 +569,7 @@ namespace EvviZo
 				ChangeVisitorStatusById(visitor_id, VisitorStatus.UnderExam);
 			}
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.SelectKarte(karte_no);
-			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.wQ(karte_no);
+			global::EvviZo.My.MyProject.Forms.MDIParentStart.childFormCustInfo.ShowCustomerByKarteNo(karte_no);
 			global::w.EtcFunction.SetNextKarteNo(karte_no);
 			global::EvviZo.My.MyProject.Forms.MDIParentStart.mode = MDIParentStart.MODE_CONSULTHISTORY;
 			FormHidingEventRaise(this, null);

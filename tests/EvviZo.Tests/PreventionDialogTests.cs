@@ -99,8 +99,8 @@ namespace EvviZo.Tests.Jobs
 			Assert.Equal(Day, shown);
 			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.True(dialog.m_is_regist);
-			Assert.Equal("陰性", dialog.doz.result_mf);
-			Assert.Equal("陽性", dialog.doz.result_antigen);
+			Assert.Equal("陰性", dialog.FilaExamDataSet.result_mf);
+			Assert.Equal("陽性", dialog.FilaExamDataSet.result_antigen);
 		}
 
 		// The flea medicine box lists the flea master; with no medicine there is nothing to add.
@@ -177,7 +177,7 @@ namespace EvviZo.Tests.Jobs
 			Assert.Contains(seen, f => f is DialogDefault);
 			Assert.Equal(new[] { Reflect.WacStop }, Messages(seen));
 			Assert.Equal(registered, Get<TextBox>(dialog, "tbx_kyoken_reg_date").Text);
-			Assert.True(dialog.exb);
+			Assert.True(dialog.RecordSaved);
 			Assert.Equal("R5-123", dialog.targetKyokenNo);
 			Assert.Equal("R5-123", Get<TextBox>(dialog, "tbx_postpone_regist_no").Text);
 			// The day as the karte writes it (its hidden format) reads as no date here: the year is today's.

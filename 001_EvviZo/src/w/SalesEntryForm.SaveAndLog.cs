@@ -278,9 +278,9 @@ namespace w {
             EvviZo.DialogSalesEditPayMethod dialog = new EvviZo.DialogSalesEditPayMethod(cashAmount, cardAmount, selfRegAmount, cardCorpBrand, isChildTenpo);
             if (dialog.ShowDialog(this) == DialogResult.OK)
             {
-                newCardAmount = new decimal(dialog.ijg);
-                newSelfRegAmount = new decimal(dialog.ijh);
-                cardCorpBrand = dialog.iji;
+                newCardAmount = new decimal(dialog.UpdateCard);
+                newSelfRegAmount = new decimal(dialog.UpdateSelfReg);
+                cardCorpBrand = dialog.UpdateCardCorp;
                 xZ();
                 xI();
             }
