@@ -209,19 +209,19 @@ namespace w
 		// BuildRecordHeader ... (the text of one field as written to the record)
 		private static string FormatRecordField(string value)
 		{
-			throw new NotSupportedException("w.EtcFunction.z(string)");
+			throw new NotSupportedException("w.EtcFunction.FormatRecordField");
 		}
 
 		// BuildRecordLine (the weight as written when record_weight_converted is on)
 		private static string FormatRecordWeight(string weight)
 		{
-			throw new NotSupportedException("w.EtcFunction.r(string)");
+			throw new NotSupportedException("w.EtcFunction.FormatRecordWeight");
 		}
 
 		// a (the text of the sex code)
 		private static string GetRecordSexText(int sex)
 		{
-			throw new NotSupportedException("w.EtcFunction.xgc");
+			throw new NotSupportedException("w.EtcFunction.GetRecordSexText");
 		}
 	}
 }
