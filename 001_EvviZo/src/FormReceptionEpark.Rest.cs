@@ -16,16 +16,23 @@ namespace EvviZo
 			lbl_warn_pastdate.Visible = false;
 			c1fg_visitor.Visible = !global::w.ClinicSettings.IsUseEparkReception();
 			c1fg_visitor_epark.Visible = global::w.ClinicSettings.IsUseEparkReception();
-			PetCheckerIn();
+			// The auto reload's CheckedChanged in InitializeComponent has already made the timer; a second one would
+			// leave the first ticking where neither the check box nor leaving the screen can stop it.
+			if (Wait_Timer_VisitorList == null) {
+				PetCheckerIn();
+			}
 		}
 
 		private void FormReceptionEpark_Shown(object sender, System.EventArgs e)
 		{
+			Wait_Timer_VisitorList.Enabled = cbx_autoreload.Checked;
 			DispVisitorList();
 		}
 
 		private void FormReceptionEpark_Activated(object sender, System.EventArgs e)
 		{
+			// Coming back to the screen starts the minute reload again, which leaving it stopped (resetChk).
+			Wait_Timer_VisitorList.Enabled = cbx_autoreload.Checked;
 			if (c1tab_reception.SelectedIndex == 1) {
 				DispHospList();
 			} else {
@@ -286,7 +293,8 @@ namespace EvviZo
 				PetCheckerIn();
 			}
 			Wait_Timer_VisitorList.Interval = 60000;
-			Wait_Timer_VisitorList.Enabled = cbx_autoreload.Checked;
+			// The reload runs only while the screen is shown: the check box is set in InitializeComponent already.
+			Wait_Timer_VisitorList.Enabled = cbx_autoreload.Checked && Visible;
 			cbx_autoreload_gray.Visible = !cbx_autoreload.Checked;
 		}
 
