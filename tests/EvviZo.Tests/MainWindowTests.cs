@@ -19,7 +19,10 @@ namespace EvviZo.Tests.Jobs
 		{
 			// A reception screen an earlier test left open stops its minute reload, as leaving it by its own buttons
 			// does (resetChk); else its tick would fire inside this test's modal loop.
-			foreach (FormReceptionEpark reception in Application.OpenForms.OfType<FormReceptionEpark>().ToList())
+			// The main window makes its reception screen at start, not yet shown and so not among the open forms.
+			object forms = Reflect.Get(typeof(MDIParentStart).Assembly.GetType("EvviZo.My.MyProject"), "Forms");
+			MDIParentStart main = (MDIParentStart)Reflect.Get(forms, "m_MDIParentStart");
+			foreach (FormReceptionEpark reception in Application.OpenForms.OfType<FormReceptionEpark>().Concat(new[] { main?.childFormReceptionEpark }).Where(r => r != null).ToList())
 			{
 				Reflect.Call(reception, "resetChk");
 			}
