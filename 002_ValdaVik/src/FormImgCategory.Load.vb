@@ -139,7 +139,7 @@ Partial Public Class FormImgCategory
         EraseNotice()
 
         ' If no add, edit, delete or row drag was done (on the categories or their groups), the dialog closes without asking.
-        If Not aln_f_change_data AndAlso Not data_changed Then
+        If Not aln_f_change_data AndAlso Not data_changed AndAlso Not afi Then
             'フォームにCancelを返却
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
             Exit Sub
