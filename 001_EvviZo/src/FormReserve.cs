@@ -455,9 +455,9 @@ namespace EvviZo
             {
                 // The reminder tool is only started when its file exists. Otherwise the path is
                 // shown and nothing runs.
-                if (!File.Exists(global::w.EtcFunction.helper_app_path))
+                if (!File.Exists(global::w.EtcFunction.rqi))
                 {
-                    string msg = "" + global::w.EtcFunction.helper_app_path + "";
+                    string msg = "" + global::w.EtcFunction.rqi + "";
                     MessageBox.Show(msg, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                     return;
                 }

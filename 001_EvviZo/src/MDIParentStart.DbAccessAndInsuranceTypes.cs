@@ -258,12 +258,12 @@ namespace EvviZo
         /// </summary>
         private void RunInsurancePlanTypeCorrection()
         {
-            // Whole days from the date in InsurancePlanTypeFixDate to today. A date still in the future gives a
+            // Whole days from the date in NdConfigName to today. A date still in the future gives a
             // negative count, so nothing runs before that day. For example, a date 10 days ahead
             // gives -10 and the method returns; on the date itself the count is 0 and the
             // migration proceeds.
             long lw = DateAndTime.DateDiff(DateInterval.Day,
-                Conversions.ToDate(MDIParentStart.InsurancePlanTypeFixDate), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
+                Conversions.ToDate(MDIParentStart.NdConfigName), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
             if (lw < 0L)
                 return;
             // Same check sequence as FixServerDbAccess, applied to ac.nz.

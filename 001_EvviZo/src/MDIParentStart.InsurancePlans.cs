@@ -146,9 +146,9 @@ namespace EvviZo
         private void ApplySetuyakuUpdate()
         {
             long lngDiffDay;
-            // The stored date string in SetuyakuUpdateDate is the start date; a zero or positive day count means
+            // The stored date string in NdConfigName2 is the start date; a zero or positive day count means
             // today is on or after it, so the migration runs from that day on.
-            lngDiffDay = DateAndTime.DateDiff(DateInterval.Day, Conversions.ToDate(SetuyakuUpdateDate), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
+            lngDiffDay = DateAndTime.DateDiff(DateInterval.Day, Conversions.ToDate(NdConfigName2), DateAndTime.Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1);
             if (lngDiffDay >= 0L)
             {
                 string strTable = Gs5_data.Tbl_Setuyaku_Luwon;

@@ -299,9 +299,9 @@ namespace EvviZo
 
 		private Timer _clockTimer;
 
-		internal static string InsurancePlanTypeFixDate = (string)global::g.kk.adzn();
+		internal static string NdConfigName = (string)global::g.kk.adzn();
 
-		internal static string SetuyakuUpdateDate = (string)global::g.kk.adzo();
+		internal static string NdConfigName2 = (string)global::g.kk.adzo();
 
 		/// <summary>
 		/// Generated event wiring: the setter unhooks Tick from the old timer before hooking the

@@ -44,9 +44,9 @@ namespace w
         internal static DataTable rsu;
 
         // Registry groups and text pieces (hidden names).
-        internal static string m_strNdRegGroup = Conversions.ToString(global::g.kk.bzip());
+        internal static string rry = Conversions.ToString(global::g.kk.bzip());
 
-        internal static string m_strHandyStartRegGroup = Conversions.ToString(global::g.kk.bziq());
+        internal static string rsk = Conversions.ToString(global::g.kk.bziq());
 
         internal static string rsq = Conversions.ToString(global::g.kk.bzir());
 
@@ -58,7 +58,7 @@ namespace w
 
         internal static string rsp = Conversions.ToString(global::g.kk.bziv());
 
-        internal static string m_strRecordInfoSection = Conversions.ToString(global::g.kk.bziw());
+        internal static string rsr = Conversions.ToString(global::g.kk.bziw());
 
         // Cached settings section (see IsUseRecordInfoFile).
         internal static string m_strRecordInfoSettings;

@@ -80,7 +80,7 @@ namespace w
         // Caller-ID (ND) device settings, kept in the ND registry key beside SINAI_RETRY.
         internal static int DeviceMode()
         {
-            return Conversions.ToInteger(EtcFunction.GetRegValue(m_strNdRegGroup, Conversions.ToString(global::g.kk.goca()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.goca()), "0"));
         }
 
         internal static int PrimaryDeviceMode()
@@ -90,13 +90,13 @@ namespace w
 
         internal static int SecondaryDeviceMode()
         {
-            return Conversions.ToInteger(EtcFunction.GetRegValue(m_strNdRegGroup, Conversions.ToString(global::g.kk.gocb()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocb()), "0"));
         }
 
         // Days of calling history the main window lists.
         internal static int HistoryDays()
         {
-            return Conversions.ToInteger(EtcFunction.GetRegValue(m_strNdRegGroup, Conversions.ToString(global::g.kk.gocc()), "0"));
+            return Conversions.ToInteger(EtcFunction.GetRegValue(rry, Conversions.ToString(global::g.kk.gocc()), "0"));
         }
     }
 }

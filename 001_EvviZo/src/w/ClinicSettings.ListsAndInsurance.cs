@@ -934,7 +934,7 @@ namespace w
                 LoadNdFromDB();
                 proc_ndb =  Conversions.ToBoolean( dtNd.Rows[0][ac.COL_IS_DB_RESET]);
 
-                string str_proc = EtcFunction.GetRegValue(m_strNdRegGroup, "ND_DBRESET", "");
+                string str_proc = EtcFunction.GetRegValue(rry, "ND_DBRESET", "");
                 // A registry value equal to ON forces a reset even when the database flag is off.
                 if (string.Compare(str_proc, ac.ON, false) == 0)
                 {
@@ -955,7 +955,7 @@ namespace w
 
                     // Clearing the registry value last means a failure above leaves it set, so the
                     // reset is retried on the next call.
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "ND_DBRESET", "");
+                    EtcFunction.SetRegValue(rry, "ND_DBRESET", "");
                 }
             }
             catch (Exception ex)
@@ -977,7 +977,7 @@ namespace w
         internal static string GetClinicChainStr()
         {
             // リストの取得
-            string str_clin_chain = EtcFunction.GetRegValue(m_strNdRegGroup, "CHAIN_STR", "");
+            string str_clin_chain = EtcFunction.GetRegValue(rry, "CHAIN_STR", "");
             return str_clin_chain;
         }
 
@@ -989,7 +989,7 @@ namespace w
         internal static int GetNdSinaiRetry()
         {
             // リストの取得
-            int str_sinai_retry = Conversions.ToInteger( EtcFunction.GetRegValue(m_strNdRegGroup, "SINAI_RETRY", Conversions.ToString(0x1e)));
+            int str_sinai_retry = Conversions.ToInteger( EtcFunction.GetRegValue(rry, "SINAI_RETRY", Conversions.ToString(0x1e)));
             return str_sinai_retry;
         }
 
@@ -1001,7 +1001,7 @@ namespace w
         internal static int GetNdSinaiTimeout()
         {
             // リストの取得
-            int str_sinai_timeout = Conversions.ToInteger( EtcFunction.GetRegValue(m_strNdRegGroup, "SINAI_TIMEOUT", Conversions.ToString(10)));
+            int str_sinai_timeout = Conversions.ToInteger( EtcFunction.GetRegValue(rry, "SINAI_TIMEOUT", Conversions.ToString(10)));
             return str_sinai_timeout;
         }
 
@@ -1012,7 +1012,7 @@ namespace w
         /// <remarks></remarks>
         internal static int GetNdOptionValue()
         {
-            int option_value = Conversions.ToInteger( EtcFunction.GetRegValue(m_strNdRegGroup, (string)global::g.kk.aagp(), (string)global::g.kk.zag()));
+            int option_value = Conversions.ToInteger( EtcFunction.GetRegValue(rry, (string)global::g.kk.aagp(), (string)global::g.kk.zag()));
             return option_value;
         }
 
@@ -1069,7 +1069,7 @@ namespace w
                     LoadNdFromDB();
                     ret_val =  Conversions.ToInteger( dtNd.Rows[0][ac.COL_APP_BINDINGS]);
 
-                    val_adb = EtcFunction.GetRegValue(m_strNdRegGroup, "ND_BINDINGS", "");
+                    val_adb = EtcFunction.GetRegValue(rry, "ND_BINDINGS", "");
                     // Only a non-empty numeric registry value is applied; it overrides the
                     // database value and is then written back to it.
                     if (!(string.Compare(val_adb, "", false) == 0) && Versioned.IsNumeric(val_adb))
@@ -1093,7 +1093,7 @@ namespace w
 
                         // The registry value is cleared after the update and reload, so the same
                         // value is not applied again on the next call.
-                        EtcFunction.SetRegValue(m_strNdRegGroup, "ND_BINDINGS", "");
+                        EtcFunction.SetRegValue(rry, "ND_BINDINGS", "");
                     }
                 }
                 catch (Exception ex)
@@ -1116,7 +1116,7 @@ namespace w
         internal static string GetJavaScriptSwitch()
         {
             // リストの取得
-            string str_def_js = EtcFunction.GetRegValue(m_strNdRegGroup, "BND_JAVA", "");
+            string str_def_js = EtcFunction.GetRegValue(rry, "BND_JAVA", "");
 
             //コンフィグにセットされていなければ許可しない。
             if (!str_def_js.StartsWith("//"))
@@ -1136,7 +1136,7 @@ namespace w
         {
 
             // リストの取得
-            string str_def_js = EtcFunction.GetRegValue(m_strNdRegGroup, "BND_APTIO", "");
+            string str_def_js = EtcFunction.GetRegValue(rry, "BND_APTIO", "");
 
             //コンフィグにセットされていなければ許可しない。
             if (!str_def_js.StartsWith("//"))
@@ -1168,27 +1168,27 @@ namespace w
                     DataRow dr_nd = tbl_nd.Rows[0];
 
                     // 動物病院チェーン文字列
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "CHAIN_STR", Conversions.ToString( dr_nd["CHAIN_STR"]));
+                    EtcFunction.SetRegValue(rry, "CHAIN_STR", Conversions.ToString( dr_nd["CHAIN_STR"]));
 
                     // Some keys are copied from the main registry key with a default, others are
                     // taken from the database row, so this registry area mirrors both sources.
-                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_RGT, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_RGT, ac.DEF_IN_APP_RGT));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_RETRY, Conversions.ToString( dr_nd[ac.COL_RETRY]));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_TIMEOUT, Conversions.ToString( dr_nd[ac.COL_TIMEOUT]));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_CHETES, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHETES, ac.DEF_IN_APP_CHETES));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, ac.IN_APP_CHT_SEQ, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHT_SEQ, (string)global::g.kk.aago()));
+                    EtcFunction.SetRegValue(rry, ac.IN_APP_RGT, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_RGT, ac.DEF_IN_APP_RGT));
+                    EtcFunction.SetRegValue(rry, ac.IN_APP_RETRY, Conversions.ToString( dr_nd[ac.COL_RETRY]));
+                    EtcFunction.SetRegValue(rry, ac.IN_APP_TIMEOUT, Conversions.ToString( dr_nd[ac.COL_TIMEOUT]));
+                    EtcFunction.SetRegValue(rry, ac.IN_APP_CHETES, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHETES, ac.DEF_IN_APP_CHETES));
+                    EtcFunction.SetRegValue(rry, ac.IN_APP_CHT_SEQ, EtcFunction.GetRegValue(ac.REG_KEY, ac.IN_APP_CHT_SEQ, (string)global::g.kk.aago()));
 
-                    EtcFunction.SetRegValue(m_strNdRegGroup, (string)global::g.kk.aagp(), Conversions.ToString( dr_nd[(string)global::g.kk.aagq()]));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "NPT_CNT", Conversions.ToString( dr_nd[ac.COL_NONEPRT_COUNT]));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "BND_JAVA", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagu(), ""));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "BND_APTIO", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagw(), ""));
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "ND_BINDINGS", Conversions.ToString( dr_nd[ac.COL_APP_BINDINGS]));
+                    EtcFunction.SetRegValue(rry, (string)global::g.kk.aagp(), Conversions.ToString( dr_nd[(string)global::g.kk.aagq()]));
+                    EtcFunction.SetRegValue(rry, "NPT_CNT", Conversions.ToString( dr_nd[ac.COL_NONEPRT_COUNT]));
+                    EtcFunction.SetRegValue(rry, "BND_JAVA", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagu(), ""));
+                    EtcFunction.SetRegValue(rry, "BND_APTIO", EtcFunction.GetRegValue(ac.REG_KEY, (string)global::g.kk.aagw(), ""));
+                    EtcFunction.SetRegValue(rry, "ND_BINDINGS", Conversions.ToString( dr_nd[ac.COL_APP_BINDINGS]));
 
                     // The polite-check flag is written as "1" when the database reset flag is on;
                     // IsPoliteMode only treats exactly "1" as enabled.
-                    EtcFunction.SetRegValue(m_strNdRegGroup, "PLT_CHEK", (Conversions.ToBoolean(dr_nd[ac.COL_IS_DB_RESET]) ? "1" : (string)global::g.kk.ylh()));
+                    EtcFunction.SetRegValue(rry, "PLT_CHEK", (Conversions.ToBoolean(dr_nd[ac.COL_IS_DB_RESET]) ? "1" : (string)global::g.kk.ylh()));
 
-                    EtcFunction.SetRegValue(m_strNdRegGroup, (string)global::g.kk.aaga(), (Conversions.ToBoolean(dr_nd[(string)global::g.kk.aaha()]) ? "1" : (string)global::g.kk.ylh()));
+                    EtcFunction.SetRegValue(rry, (string)global::g.kk.aaga(), (Conversions.ToBoolean(dr_nd[(string)global::g.kk.aaha()]) ? "1" : (string)global::g.kk.ylh()));
                 }
             }
             catch (Exception ex)
@@ -1211,7 +1211,7 @@ namespace w
             // missing or empty, so an existing value is never refreshed here.
             if (EtcFunction.IsServerPC())
             {
-                string reg_path = ac.REG_PATH + (string)global::g.kk.xpx() + m_strNdRegGroup;
+                string reg_path = ac.REG_PATH + (string)global::g.kk.xpx() + rry;
                 object reg_val = Registry.GetValue(reg_path, "PLT_CHEK", "");
                 if (reg_val == null || string.Compare(Conversions.ToString(reg_val), "", false) == 0)
                 {
@@ -1220,7 +1220,7 @@ namespace w
             }
 
             // リストの取得
-            string str_is_nd = EtcFunction.GetRegValue(m_strNdRegGroup, "PLT_CHEK", "");
+            string str_is_nd = EtcFunction.GetRegValue(rry, "PLT_CHEK", "");
 
             // Any value other than exactly "1", including empty, means off.
             return string.Compare(str_is_nd, "1", false) == 0;
@@ -1233,7 +1233,7 @@ namespace w
         /// <remarks></remarks>
         internal static bool IsNdOptionOn()
         {
-            string str_is_on = EtcFunction.GetRegValue(m_strNdRegGroup, (string)global::g.kk.aaga(), "");
+            string str_is_on = EtcFunction.GetRegValue(rry, (string)global::g.kk.aaga(), "");
 
             // Only exactly "1" counts as on; a missing value reads as empty and means off.
             return string.Compare(str_is_on, "1", false) == 0;

@@ -728,7 +728,7 @@ namespace w
 
         internal static void LoadRecordInfoSettings()
         {
-            LoadSettingSection(ClinicSettings.m_strRecordInfoSection);
+            LoadSettingSection(ClinicSettings.rsr);
         }
 
         /// <summary>

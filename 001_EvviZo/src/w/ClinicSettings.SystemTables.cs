@@ -540,7 +540,7 @@ namespace w
             {
                 // The registry group is initialised only on the server PC, and only when its flag
                 // value is missing or empty. A value of null means the key does not exist yet.
-                string groupName = ac.REG_PATH + @"\" + m_strHandyStartRegGroup;
+                string groupName = ac.REG_PATH + @"\" + rsk;
 
                 Object valueVer = Registry.GetValue(groupName, (string)global::g.kk.aaau(), ""); //初期値はnull
                 if(valueVer == null || Convert.ToString(valueVer) == "")
@@ -554,7 +554,7 @@ namespace w
             if (xkf() == true)
                 ret = false;
             else
-                ret = global::w.EtcFunction.GetRegValue(m_strHandyStartRegGroup, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()) == (string)global::g.kk.zaf() ? true : false;
+                ret = global::w.EtcFunction.GetRegValue(rsk, (string)global::g.kk.aaau(), (string)global::g.kk.ylh()) == (string)global::g.kk.zaf() ? true : false;
             return ret;
         }
         #endregion for 仓 end
@@ -614,13 +614,13 @@ namespace w
 
                     DataRow dr = dt.Rows[0];
 
-                    global::w.EtcFunction.SetRegValue(m_strHandyStartRegGroup, ac.REG_NAME_HANDY_START_PAGE, Convert.ToString(dr[ac.PD_GRIDPG]));
+                    global::w.EtcFunction.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PAGE, Convert.ToString(dr[ac.PD_GRIDPG]));
                     // The start password is copied from the cash drawer port registry value, not
                     // from the database row.
-                    global::w.EtcFunction.SetRegValue(m_strHandyStartRegGroup, ac.REG_NAME_HANDY_START_PASS, global::w.EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_CASHDRAWER, ""));
+                    global::w.EtcFunction.SetRegValue(rsk, ac.REG_NAME_HANDY_START_PASS, global::w.EtcFunction.GetRegValue(ac.REG_GROUP_NAME_WINDOW, ac.REG_NAME_PORT_CASHDRAWER, ""));
                     // The flag is stored as one of two registry strings. It is the same pair that
                     // CheckEnableStartCommonkey compares against.
-                    global::w.EtcFunction.SetRegValue(m_strHandyStartRegGroup, (string)global::g.kk.aaau(), Convert.ToBoolean(dr[ac.PD_GRIDPG_PWD]) == false ? (string)global::g.kk.ylh() : (string)global::g.kk.zaf());
+                    global::w.EtcFunction.SetRegValue(rsk, (string)global::g.kk.aaau(), Convert.ToBoolean(dr[ac.PD_GRIDPG_PWD]) == false ? (string)global::g.kk.ylh() : (string)global::g.kk.zaf());
                 }
             }
             catch (Exception ex)

@@ -14,9 +14,9 @@ namespace w
 
 		internal static string test_model = "";
 
-		private static string warning_file = Conversions.ToString(global::g.kk.gocg());
+		private static string rqm = Conversions.ToString(global::g.kk.gocg());
 
-		private static string error_log_file = Conversions.ToString(global::g.kk.goch());
+		private static string rqn = Conversions.ToString(global::g.kk.goch());
 
 		// The stored credentials (EnumServices).
 		[System.Runtime.InteropServices.DllImport("advapi32.dll", EntryPoint = "CredEnumerateW", CharSet = System.Runtime.InteropServices.CharSet.Unicode, SetLastError = true)]

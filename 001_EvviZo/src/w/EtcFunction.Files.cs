@@ -125,10 +125,10 @@ namespace w
 			}
 		}
 
-		// Starts the reminder tool (its path is helper_app_path).
+		// Starts the reminder tool (its path is rqi).
 		internal static void StartHelperApp()
 		{
-			System.Diagnostics.Process.Start(helper_app_path);
+			System.Diagnostics.Process.Start(rqi);
 		}
 	}
 }

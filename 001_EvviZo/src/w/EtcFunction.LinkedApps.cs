@@ -154,12 +154,12 @@ namespace w
             int num;
             try
             {
-                if (File.Exists(pet_link_in_file))
+                if (File.Exists(rqd))
                 {
                     // -1 is the "no valid pet" marker. It stays -1 when the file content is not
                     // numeric, and it is reset to -1 when the count query returns 0.
                     num = -1;
-                    StreamReader reader = new StreamReader(pet_link_in_file, Encoding.GetEncoding((string)kk.zzp()));
+                    StreamReader reader = new StreamReader(rqd, Encoding.GetEncoding((string)kk.zzp()));
                     try
                     {
                         string s = reader.ReadToEnd().Trim();
@@ -222,7 +222,7 @@ namespace w
 
         /// <summary>
         /// Starts the viewer with the pet number as a quoted argument, only when the executable at
-        /// linked_app_path exists. If a process named after linked_app_name is already running, it is brought to the front
+        /// rqb exists. If a process named after rqa is already running, it is brought to the front
         /// instead, and the number is not passed.
         /// </summary>
         internal static void StartLinkedApp(int petNo)
@@ -230,16 +230,16 @@ namespace w
             try
             {
                 string str2;
-                if (File.Exists(linked_app_path))
+                if (File.Exists(rqb))
                 {
-                    str2 = Path.GetFileNameWithoutExtension(linked_app_name);
-                    // The process lookup uses the name from linked_app_name while the launch uses the path in
-                    // linked_app_path. Both must refer to the same program, or a second copy will start.
+                    str2 = Path.GetFileNameWithoutExtension(rqa);
+                    // The process lookup uses the name from rqa while the launch uses the path in
+                    // rqb. Both must refer to the same program, or a second copy will start.
                     Process[] processesByName = Process.GetProcessesByName(str2);
                     if (processesByName.Length == 0)
                     {
                         Process process = new Process();
-                        process.StartInfo.FileName = linked_app_path;
+                        process.StartInfo.FileName = rqb;
                         process.StartInfo.Arguments = ((string)kk.xua()) + Conversions.ToString(petNo) + ((string)kk.xua());
                         process.Start();
                         // WaitForInputIdle blocks until the new process is ready for input. Close
@@ -285,7 +285,7 @@ namespace w
             {
                 if (xet() == ac.ProductType.Enterprise)
                 {
-                    string path = Application.StartupPath+ ((string)kk.xpx()) + pet_link_out_file;
+                    string path = Application.StartupPath+ ((string)kk.xpx()) + rqc;
                     StreamWriter writer = new StreamWriter(path, false, Encoding.GetEncoding((string)kk.zzp()));
                     try
                     {
@@ -314,7 +314,7 @@ namespace w
         /// </summary>
         internal static void CloseLinkedApp()
         {
-            string str = Path.GetFileNameWithoutExtension(linked_app_name);
+            string str = Path.GetFileNameWithoutExtension(rqa);
             Process[] processesByName = Process.GetProcessesByName(str);
             if (processesByName.Length > 0)
             {
@@ -353,7 +353,7 @@ namespace w
                             connection.Dispose();
                         }
                     }
-                    string path = Application.StartupPath+ ((string)kk.xpx())+  pet_link_out_file;
+                    string path = Application.StartupPath+ ((string)kk.xpx())+  rqc;
                     StreamWriter writer = new StreamWriter(path, false, Encoding.GetEncoding((string)kk.zzp()));
                     try
                     {

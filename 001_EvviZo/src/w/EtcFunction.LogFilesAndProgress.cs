@@ -23,14 +23,14 @@ namespace w
         {
             // File logging is switched on only when the log file already exists. This method never
             // creates the file.
-            if (!File.Exists(text_log_file))
+            if (!File.Exists(rqp))
             {
                 return;
             }
 
             try
             {
-                using (StreamWriter writer = new StreamWriter(text_log_file, true))
+                using (StreamWriter writer = new StreamWriter(rqp, true))
                 {
                     writer.WriteLine(f);
                 }

@@ -839,25 +839,25 @@ namespace w
             return result;
         }
         /// <summary>
-        /// When the file warning_file + ".txt" exists it is deleted, and a failed delete is recorded in error_log_file.
-        /// Returns whether error_log_file exists afterwards. When that file is absent, error_log_file is neither created
+        /// When the file rqm + ".txt" exists it is deleted, and a failed delete is recorded in rqn.
+        /// Returns whether rqn exists afterwards. When that file is absent, rqn is neither created
         /// nor checked beyond its existence.
         /// </summary>
         internal static bool CheckLogFile()
         {
-            if (File.Exists(warning_file + ".txt"))
+            if (File.Exists(rqm + ".txt"))
             {
                 try
                 {
-                    File.Delete(warning_file + ".txt");
+                    File.Delete(rqm + ".txt");
                 }
                 catch (Exception ex3)
                 {
                     ProjectData.SetProjectError(ex3);
                     Exception ex = ex3;
                     // This writer is not in append mode, so it replaces the earlier contents of
-                    // error_log_file with the failure note.
-                    StreamWriter streamWriter = new StreamWriter(error_log_file);
+                    // rqn with the failure note.
+                    StreamWriter streamWriter = new StreamWriter(rqn);
                     try
                     {
                         streamWriter.WriteLine("");
@@ -876,10 +876,10 @@ namespace w
                     }
                     ProjectData.ClearProjectError();
                 }
-                // Creates an empty error_log_file so the later append writers have a file to open.
-                if (!File.Exists(error_log_file))
+                // Creates an empty rqn so the later append writers have a file to open.
+                if (!File.Exists(rqn))
                 {
-                    StreamWriter streamWriter2 = new StreamWriter(error_log_file);
+                    StreamWriter streamWriter2 = new StreamWriter(rqn);
                     try
                     {
                         streamWriter2.Close();
@@ -893,10 +893,10 @@ namespace w
                     }
                 }
             }
-            return File.Exists(error_log_file);
+            return File.Exists(rqn);
         }
         /// <summary>
-        /// Appends one time-stamped line to error_log_file. Nothing is written when CheckLogFile returns
+        /// Appends one time-stamped line to rqn. Nothing is written when CheckLogFile returns
         /// false.
         /// </summary>
         internal static void WriteErrorLog(string sWstr)
@@ -904,7 +904,7 @@ namespace w
             if (!CheckLogFile()) { }
             else
             {
-                StreamWriter streamWriter = new StreamWriter(error_log_file, true);
+                StreamWriter streamWriter = new StreamWriter(rqn, true);
                 try
                 {
                     DateTime now = DateAndTime.Now;

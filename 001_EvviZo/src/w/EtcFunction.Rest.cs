@@ -15,27 +15,27 @@ namespace w
 	static partial class EtcFunction
 	{
 		// Run log files and helper programs (hidden names).
-		private static string run_log_file = Conversions.ToString(kk.bzic());
+		private static string rqe = Conversions.ToString(kk.bzic());
 
-		private static string text_log_file = Conversions.ToString(kk.bzid());
+		private static string rqp = Conversions.ToString(kk.bzid());
 
-		private static string linked_app_name = Conversions.ToString(kk.bzie());
+		private static string rqa = Conversions.ToString(kk.bzie());
 
-		private static string linked_app_path = Conversions.ToString(kk.bzif());
+		private static string rqb = Conversions.ToString(kk.bzif());
 
-		private static string pet_link_out_file = Conversions.ToString(kk.bzig());
+		private static string rqc = Conversions.ToString(kk.bzig());
 
-		private static string pet_link_in_file = Conversions.ToString(kk.bzih());
+		private static string rqd = Conversions.ToString(kk.bzih());
 
-		private static string viewer_app_path = Conversions.ToString(kk.bzii());
+		private static string rqh = Conversions.ToString(kk.bzii());
 
-		internal static string helper_app_path = Conversions.ToString(kk.bzij());
+		internal static string rqi = Conversions.ToString(kk.bzij());
 
-		private static string registry_flag_name = Conversions.ToString(kk.bzik());
+		private static string rpc = Conversions.ToString(kk.bzik());
 
-		private static Regex first_filter_pattern = new Regex(Conversions.ToString(kk.bzil()));
+		private static Regex rqf = new Regex(Conversions.ToString(kk.bzil()));
 
-		private static Regex second_filter_pattern = new Regex(Conversions.ToString(kk.bzim()));
+		private static Regex rqg = new Regex(Conversions.ToString(kk.bzim()));
 
 		// Field count of the spec import file: the columns of CreateDataTable.
 		private static int spec_import_field_count = 26;

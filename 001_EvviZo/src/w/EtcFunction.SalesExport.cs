@@ -575,7 +575,7 @@ namespace w
         internal static bool IsRegistryFlagSet() {
             bool result = false;
             try {
-                string value = GetRegValue(kk.zac(), registry_flag_name, "");
+                string value = GetRegValue(kk.zac(), rpc, "");
                 if (Operators.CompareString(value, kk.zaf(), false) == 0) {
                     result = true;
                 } else {

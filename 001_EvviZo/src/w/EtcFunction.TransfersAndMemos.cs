@@ -277,7 +277,7 @@ namespace w
                 Application.DoEvents();
                 string path = System.Reflection.Assembly.GetExecutingAssembly().Location;
                 string path2 = Path.GetDirectoryName(Path.GetDirectoryName(path)) + kk.aaql();
-                string file = path2 + run_log_file;
+                string file = path2 + rqe;
                 StreamWriter streamWriter = new StreamWriter(file, false);
                 try
                 {
@@ -311,7 +311,7 @@ namespace w
             {
                 string path = System.Reflection.Assembly.GetExecutingAssembly().Location;
                 string path2 = Path.GetDirectoryName(Path.GetDirectoryName(path)) + kk.aaql();
-                string file = path2 + run_log_file;
+                string file = path2 + rqe;
                 StreamWriter streamWriter = new StreamWriter(file, append: true);
                 try
                 {
@@ -333,7 +333,7 @@ namespace w
             }
         }
         /// <summary>
-        /// Keeps only the characters that match first_filter_pattern, tested one at a time in their original order.
+        /// Keeps only the characters that match rqf, tested one at a time in their original order.
         /// An empty string returns an empty string, and a null argument throws.
         /// </summary>
         private static string FilterWithFirstPattern(string text)
@@ -343,7 +343,7 @@ namespace w
             for (int j = 0; j <= num; j = checked(j + 1))
             {
                 string input = Conversions.ToString(text[j]);
-                if (first_filter_pattern.IsMatch(input))
+                if (rqf.IsMatch(input))
                 {
                     filtered.Append(input);
                 }
@@ -352,7 +352,7 @@ namespace w
             return result;
         }
         /// <summary>
-        /// Same as FilterWithFirstPattern, but each character is tested against second_filter_pattern.
+        /// Same as FilterWithFirstPattern, but each character is tested against rqg.
         /// </summary>
         private static string FilterWithSecondPattern(string text)
         {
@@ -361,7 +361,7 @@ namespace w
             for (int j = 0; j <= num; j = checked(j + 1))
             {
                 string input = Conversions.ToString(text[j]);
-                if (second_filter_pattern.IsMatch(input))
+                if (rqg.IsMatch(input))
                 {
                     filtered.Append(input);
                 }
@@ -378,7 +378,7 @@ namespace w
         {
             try
             {
-                string processName = Path.GetFileNameWithoutExtension(helper_app_path);
+                string processName = Path.GetFileNameWithoutExtension(rqi);
                 
                 Process[] processesByName = Process.GetProcessesByName(processName);
                 if (processesByName.Length > 0)
@@ -388,7 +388,7 @@ namespace w
                 Process process = new Process();
                 try
                 {
-                    process.StartInfo.FileName = helper_app_path;
+                    process.StartInfo.FileName = rqi;
                     process.Start();
                     // Waits until the new process is idle and ready for input; this throws if the
                     // program has no message loop, and that error ends up in the warning below.
@@ -418,7 +418,7 @@ namespace w
         /// </summary>
         internal static void CloseViewerApp()
         {
-            string processName = Path.GetFileNameWithoutExtension(viewer_app_path);
+            string processName = Path.GetFileNameWithoutExtension(rqh);
             Process[] processesByName = Process.GetProcessesByName(processName);
             if (processesByName.Length > 0)
             {
