@@ -948,11 +948,5 @@ namespace EvviZo
 		/// Set when the karte is to show the saved record once the dialog has closed.
 		/// </summary>
 		internal bool ShowSavedRecord;
-
-		// The saved record the karte shows.
-		internal int SavedKensaId
-		{
-			get { return kensa_id; }
-		}
 	}
 }
