@@ -45,12 +45,13 @@ namespace EvviZo
 			tbx_new_filename_TextChanged(tbx_new_filename, EventArgs.Empty);
 		}
 
-		// The new name may be saved when it is a valid file name not yet at the destination.
+		// The new name may be saved when it is a valid file name not yet at the destination (the designer's text
+		// comes before the destination is known).
 		private void tbx_new_filename_TextChanged(object sender, EventArgs e)
 		{
 			string name = tbx_new_filename.Text.Trim();
 			bool valid = name.Length != 0 && name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0;
-			bool exists = valid && File.Exists(Path.Combine(dest_dir, name + lbl_ext.Text));
+			bool exists = valid && dest_dir != null && File.Exists(Path.Combine(dest_dir, name + lbl_ext.Text));
 			lbl_warn.Visible = !valid || exists;
 			btn_alias_save.Enabled = tbx_new_filename.Enabled && valid && !exists;
 		}

@@ -94,6 +94,29 @@ namespace EvviZo.Tests.Jobs
 			Assert.False(added);
 		}
 
+		// The web page's copy to the publishing folder, where a file of its name is already: the dialog takes
+		// another name for it.
+		[Fact]
+		public void OverWriteTakesAnotherName()
+		{
+			string folder = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"));
+			string page = System.IO.Path.Combine(folder, "karte", "page.html");
+			System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(page));
+			System.IO.File.WriteAllText(page, "new");
+			System.IO.File.WriteAllText(System.IO.Path.Combine(folder, "page.html"), "old");
+			DialogOverWrite dialog = new DialogOverWrite(page, folder);
+			List<Form> seen;
+			Reflect.ShowDialogWorked(dialog, () =>
+			{
+				Reflect.Press(Reflect.Get(dialog, "btn_alias_input"));
+				((TextBox)Reflect.Get(dialog, "tbx_new_filename")).Text = "page2";
+				Reflect.Press(Reflect.Get(dialog, "btn_alias_save"));
+			}, out seen);
+
+			System.IO.Directory.Delete(folder, true);
+			Assert.Equal("page2.html", dialog.NewFileName);
+		}
+
 		[Fact]
 		public void MemoEntryAsksBeforeSaving()
 		{
