@@ -118,10 +118,15 @@ namespace EvviZo
             pnl_btns.Controls.Add(btn_alias_input);
             pnl_btns.Controls.Add(btn_cancel);
             pnl_btns.Controls.Add(btn_overwrite);
+            pnl_btns.Controls.Add(Label1);
+            pnl_btns.Controls.Add(tbx_new_filename);
+            pnl_btns.Controls.Add(lbl_ext);
+            pnl_btns.Controls.Add(btn_alias_save);
+            pnl_btns.Controls.Add(lbl_warn);
             pnl_btns.Dock = DockStyle.Bottom;
-            pnl_btns.Location = new Point(0, 383);
+            pnl_btns.Location = new Point(0, 478);
             pnl_btns.Name = "pnl_btns";
-            pnl_btns.Size = new Size(473, 43);
+            pnl_btns.Size = new Size(473, 112);
             pnl_btns.TabIndex = 4;
             // 
             // btn_alias_input
@@ -154,6 +159,7 @@ namespace EvviZo
             // lbl_msg
             // 
             lbl_msg.AutoSize = true;
+            lbl_msg.Dock = DockStyle.Top;
             lbl_msg.Font = new Font("Yu Gothic UI", 9.75F, FontStyle.Regular, GraphicsUnit.Point, 128);
             lbl_msg.Location = new Point(47, 2);
             lbl_msg.Name = "lbl_msg";
@@ -164,6 +170,7 @@ namespace EvviZo
             // lbl_filename
             // 
             lbl_filename.BorderStyle = BorderStyle.FixedSingle;
+            lbl_filename.Dock = DockStyle.Top;
             lbl_filename.Font = new Font("Yu Gothic UI", 11.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
             lbl_filename.Location = new Point(124, 7);
             lbl_filename.Name = "lbl_filename";
@@ -179,7 +186,7 @@ namespace EvviZo
             Label5.BorderStyle = BorderStyle.FixedSingle;
             Label5.Font = new Font("Yu Gothic UI", 9.75F, FontStyle.Bold, GraphicsUnit.Point, 128);
             Label5.ForeColor = Color.White;
-            Label5.Location = new Point(12, 37);
+            Label5.Location = new Point(5, 119);
             Label5.Name = "Label5";
             Label5.Size = new Size(23, 21);
             Label5.TabIndex = 4;
@@ -204,6 +211,7 @@ namespace EvviZo
             Panel1.Controls.Add(lbl_size_new);
             Panel1.Controls.Add(Label12);
             Panel1.Controls.Add(Label13);
+            Panel1.Dock = DockStyle.Top;
             Panel1.Font = new Font("Yu Gothic UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
             Panel1.Location = new Point(37, 143);
             Panel1.Name = "Panel1";
@@ -247,6 +255,7 @@ namespace EvviZo
             Panel2.Controls.Add(lbl_date_new);
             Panel2.Controls.Add(Label15);
             Panel2.Controls.Add(Label16);
+            Panel2.Dock = DockStyle.Top;
             Panel2.Font = new Font("Yu Gothic UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
             Panel2.Location = new Point(37, 197);
             Panel2.Name = "Panel2";
@@ -301,7 +310,7 @@ namespace EvviZo
             GroupBox1.Controls.Add(pbx_icon);
             GroupBox1.Location = new Point(6, 17);
             GroupBox1.Name = "GroupBox1";
-            GroupBox1.Size = new Size(140, 359);
+            GroupBox1.Size = new Size(140, 240);
             GroupBox1.TabIndex = 0;
             GroupBox1.TabStop = false;
             GroupBox1.Text = "GroupBox1";
@@ -322,6 +331,8 @@ namespace EvviZo
             GroupBox2.Controls.Add(pnl_path_new);
             GroupBox2.Controls.Add(Panel5);
             GroupBox2.Controls.Add(Panel6);
+            GroupBox2.Controls.Add(Label5);
+            GroupBox2.Dock = DockStyle.Fill;
             GroupBox2.Font = new Font("Yu Gothic UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
             GroupBox2.ForeColor = SystemColors.WindowText;
             GroupBox2.Location = new Point(155, 0);
@@ -417,9 +428,9 @@ namespace EvviZo
             // 
             tbx_new_filename.Font = new Font("Yu Gothic UI", 11.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
             tbx_new_filename.ForeColor = SystemColors.WindowText;
-            tbx_new_filename.Location = new Point(4, 9);
+            tbx_new_filename.Location = new Point(73, 43);
             tbx_new_filename.Name = "tbx_new_filename";
-            tbx_new_filename.Size = new Size(336, 27);
+            tbx_new_filename.Size = new Size(250, 27);
             tbx_new_filename.TabIndex = 21;
             tbx_new_filename.Text = "XXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXXX";
             // 
@@ -428,7 +439,7 @@ namespace EvviZo
             lbl_warn.AutoSize = true;
             lbl_warn.BackColor = Color.FromArgb(255, 192, 192);
             lbl_warn.Font = new Font("Yu Gothic UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
-            lbl_warn.Location = new Point(63, 39);
+            lbl_warn.Location = new Point(73, 73);
             lbl_warn.Name = "lbl_warn";
             lbl_warn.Size = new Size(368, 30);
             lbl_warn.TabIndex = 22;
@@ -441,7 +452,7 @@ namespace EvviZo
             Label1.BackColor = Color.FromArgb(128, 255, 128);
             Label1.BorderStyle = BorderStyle.FixedSingle;
             Label1.Font = new Font("Yu Gothic UI", 10.5F, FontStyle.Regular, GraphicsUnit.Point, 128);
-            Label1.Location = new Point(58, 9);
+            Label1.Location = new Point(3, 45);
             Label1.Name = "Label1";
             Label1.Size = new Size(67, 23);
             Label1.TabIndex = 23;
@@ -452,7 +463,7 @@ namespace EvviZo
             btn_alias_save.BackColor = Color.LightYellow;
             btn_alias_save.Enabled = false;
             btn_alias_save.Font = new Font("Yu Gothic UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
-            btn_alias_save.Location = new Point(337, 9);
+            btn_alias_save.Location = new Point(374, 43);
             btn_alias_save.Name = "btn_alias_save";
             btn_alias_save.Size = new Size(94, 27);
             btn_alias_save.TabIndex = 24;
@@ -463,9 +474,9 @@ namespace EvviZo
             // 
             lbl_ext.BorderStyle = BorderStyle.FixedSingle;
             lbl_ext.Font = new Font("Yu Gothic UI", 11.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
-            lbl_ext.Location = new Point(82, 7);
+            lbl_ext.Location = new Point(326, 43);
             lbl_ext.Name = "lbl_ext";
-            lbl_ext.Size = new Size(328, 29);
+            lbl_ext.Size = new Size(45, 27);
             lbl_ext.TabIndex = 25;
             lbl_ext.Text = "SSS";
             lbl_ext.TextAlign = ContentAlignment.MiddleLeft;
@@ -475,12 +486,16 @@ namespace EvviZo
             AcceptButton = btn_overwrite;
             AutoScaleDimensions = new SizeF(7F, 13F);
             AutoScaleMode = AutoScaleMode.Font;
-            AutoSize = true;
+            AutoSize = false;
             BackColor = Color.FromArgb(255, 227, 198);
-            ClientSize = new Size(473, 426);
+            ClientSize = new Size(473, 590);
             Controls.Add(GroupBox2);
             Controls.Add(pnl_btns);
             Controls.Add(Panel3);
+            Controls.Add(Panel2);
+            Controls.Add(Panel1);
+            Controls.Add(lbl_filename);
+            Controls.Add(lbl_msg);
             Font = new Font("Yu Gothic UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, 128);
             FormBorderStyle = FormBorderStyle.FixedSingle;
             MaximizeBox = false;
@@ -488,10 +503,11 @@ namespace EvviZo
             Name = "DialogOverWrite";
             StartPosition = FormStartPosition.CenterScreen;
             Text = "既存ファイルの保存";
-            Controls.SetChildIndex(Panel3, 0);
             Controls.SetChildIndex(pnl_btns, 0);
+            Controls.SetChildIndex(Panel3, 0);
             Controls.SetChildIndex(GroupBox2, 0);
             pnl_btns.ResumeLayout(false);
+            pnl_btns.PerformLayout();
             Panel1.ResumeLayout(false);
             Panel1.PerformLayout();
             Panel2.ResumeLayout(false);
@@ -499,12 +515,14 @@ namespace EvviZo
             Panel3.ResumeLayout(false);
             ((System.ComponentModel.ISupportInitialize)pbx_icon).EndInit();
             GroupBox2.ResumeLayout(false);
+            GroupBox2.PerformLayout();
             pnl_path_new.ResumeLayout(false);
             Panel5.ResumeLayout(false);
             Panel5.PerformLayout();
             Panel6.ResumeLayout(false);
             Panel6.PerformLayout();
             ResumeLayout(false);
+            PerformLayout();
         }
 
         internal virtual Panel pnl_btns { get; set; }

@@ -17,6 +17,7 @@ namespace EvviZo
 		{
 			string dest_path = Path.Combine(dest_dir, src_filename);
 			lbl_filename.Text = src_filename;
+			lbl_msg.Text = lbl_msg.Text.Replace("{%1}", src_filename);
 			lbl_path_src.Text = src_path;
 			if (File.Exists(src_path))
 			{

@@ -94,8 +94,8 @@ namespace EvviZo.Tests.Jobs
 			Assert.False(added);
 		}
 
-		// The web page's copy to the publishing folder, where a file of its name is already: the dialog takes
-		// another name for it.
+		// The web page's copy to the publishing folder, where a file of its name is already: the dialog shows the
+		// message, the file and its size and date, and takes another name for it.
 		[Fact]
 		public void OverWriteTakesAnotherName()
 		{
@@ -106,14 +106,23 @@ namespace EvviZo.Tests.Jobs
 			System.IO.File.WriteAllText(System.IO.Path.Combine(folder, "page.html"), "old");
 			DialogOverWrite dialog = new DialogOverWrite(page, folder);
 			List<Form> seen;
+			string[] shown = null;
 			Reflect.ShowDialogWorked(dialog, () =>
 			{
+				// Each on the dialog, inside its container.
+				shown = new[] { "lbl_msg", "lbl_filename", "Panel1", "Panel2", "tbx_new_filename", "btn_alias_save", "btn_cancel" }.Where(name =>
+				{
+					Control c = (Control)Reflect.Get(dialog, name);
+					return c.FindForm() == dialog && c.Parent.RectangleToScreen(c.Parent.ClientRectangle).Contains(c.RectangleToScreen(c.ClientRectangle));
+				}).ToArray();
 				Reflect.Press(Reflect.Get(dialog, "btn_alias_input"));
 				((TextBox)Reflect.Get(dialog, "tbx_new_filename")).Text = "page2";
 				Reflect.Press(Reflect.Get(dialog, "btn_alias_save"));
 			}, out seen);
 
 			System.IO.Directory.Delete(folder, true);
+			Assert.Equal(new[] { "lbl_msg", "lbl_filename", "Panel1", "Panel2", "tbx_new_filename", "btn_alias_save", "btn_cancel" }, shown);
+			Assert.StartsWith("ファイル名： page.html", ((Label)Reflect.Get(dialog, "lbl_msg")).Text);
 			Assert.Equal("page2.html", dialog.NewFileName);
 		}
 
