@@ -101,11 +101,13 @@ namespace EvviZo
 					//登録対象のデータが変更されているか確認
 					DataTable dtCheck = new DataTable();
 					SqlCommand cmdCheck = cmd;
-					// Rows found here block the save: the memo is treated as already changed
+					// Rows found here block the save: a comment of the day's consult updated after
+					// the one this dialog holds (none for a new memo) means the memo was changed
 					// elsewhere, the first row becomes the current data and the grids are reloaded
 					// instead of writing.
-					cmdCheck.CommandText = "SELECT * FROM " + modMain.TBL_COMMENT + ", " + modMain.TBL_CONSULT_HISTORY + " WHERE " + modHorseKarte.COMMENT_HORSE_ID + " = " + Conversions.ToString(_pet_id) + " AND " + modHorseKarte.COMMENT_DATE + " = @consult_date AND " + modHorseKarte.COMMENT_UPDATE_DATE;
+					cmdCheck.CommandText = "SELECT * FROM " + modMain.TBL_COMMENT + ", " + modMain.TBL_CONSULT_HISTORY + " WHERE " + modMain.TBL_COMMENT + "." + modHorseKarte.COMMENT_HORSE_ID + " = " + Conversions.ToString(_pet_id) + " AND " + modHorseKarte.COMMENT_DATE + " = @consult_date AND " + modHorseKarte.COMMENT_UPDATE_DATE + " > @update_date AND " + modMain.TBL_CONSULT_HISTORY + "." + modHorseKarte.CONSULT_RIREKI_ID + " = " + Conversions.ToString(_history_id);
 					cmdCheck.Parameters.AddWithValue("@consult_date", _consult_date);
+					cmdCheck.Parameters.AddWithValue("@update_date", _data_row == null ? DBNull.Value : _data_row[modHorseKarte.COMMENT_UPDATE_DATE]);
 					dtCheck.Load(cmdCheck.ExecuteReader());
 					cmdCheck.Parameters.Clear();
 					if (dtCheck.Rows.Count > 0)
