@@ -69,14 +69,14 @@ using System.Drawing.Imaging;
 			if ((rowaucd != -1))
 			{
 				// The bounds are built by joining digits as text, not by arithmetic. For mode=1
-				// and rowaucd=3, kind=139999 and kind2=149999, so the select takes the codes
-				// strictly between them.
-				int kind = Conversions.ToInteger(Conversions.ToString(mode) + Conversions.ToString(rowaucd) + "9999");
+				// and rowaucd=3, kind=130000 and kind2=140000, so the select takes the codes
+				// strictly between them, those of section 3.
+				int kind = Conversions.ToInteger(Conversions.ToString(mode) + Conversions.ToString(rowaucd) + "0000");
 				int kind2 = 0;
 				if (rowaucd < 9)
 				{
 					//次の科目区分を求める()
-					kind2 = Conversions.ToInteger(Conversions.ToString(mode) + Conversions.ToString(rowaucd + 1) + "9999");
+					kind2 = Conversions.ToInteger(Conversions.ToString(mode) + Conversions.ToString(rowaucd + 1) + "0000");
 				}
 				else
 				{
