@@ -334,7 +334,7 @@ namespace w
                         // Shows the status but does not set intRetCode, so the caller can get 0
                         // back with the set-up unfinished. Only sBln_RWInitFlag tells the two
                         // apart.
-                        if (bytResponse[2] != 0x30 && bytResponse[3] != 0x30)
+                        if (bytResponse[2] != 0x30 || bytResponse[3] != 0x30)
                         {
                             MessageBox.Show((string)(g.kk.zzl()) +
                                             getDecordRSP1(ref bytResponse[1]) +
@@ -361,7 +361,7 @@ namespace w
                                     break;
                                 }
 
-                                if (bytResponse[2] != 0x30 && bytResponse[3] != 0x30)
+                                if (bytResponse[2] != 0x30 || bytResponse[3] != 0x30)
                                 {
                                     MessageBox.Show((string)(g.kk.zzl()) +
                                                     getDecordRSP1(ref bytResponse[1]) +
@@ -383,7 +383,7 @@ namespace w
                                 intRetCode = CRWLSetPrint2(ref bytResponse[1], checked((byte)bCard), 0x30, 0x30, 0x30);
                                 if (intRetCode == 0)
                                 {
-                                    if (bytResponse[2] != 0x30 && bytResponse[3] != 0x30)
+                                    if (bytResponse[2] != 0x30 || bytResponse[3] != 0x30)
                                     {
                                         MessageBox.Show((string)(g.kk.zzl()) +
                                                         getDecordRSP1(ref bytResponse[1]) +
@@ -401,7 +401,7 @@ namespace w
                                         intRetCode = CRWLSetRetry(ref bytResponse[1], checked((byte)global::w.RewriteCard.ComParaRW.Retry));
                                         if (intRetCode == 0)
                                         {
-                                            if (bytResponse[2] != 0x30 && bytResponse[3] != 0x30)
+                                            if (bytResponse[2] != 0x30 || bytResponse[3] != 0x30)
                                             {
                                                 MessageBox.Show((string)(g.kk.zzl()) +
                                                                 getDecordRSP1(ref bytResponse[1]) +
