@@ -226,7 +226,7 @@ Partial Module AbsControl
             If sRet <> CRW_SUCCESS Then
                 GoTo INIT_ERR_EXIT
                 'レスポンスコードのチェック
-            ElseIf ByRes(2) <> RSP2OK And ByRes(3) <> RSP3OK Then
+            ElseIf ByRes(2) <> RSP2OK Or ByRes(3) <> RSP3OK Then
                 MessageBox.Show(CStr(ap.dbc) & getDecordRSP1(ByRes(1)) & CStr(ap.dai) & getDecordRSP2(ByRes(2)) & CStr(ap.daj) & getDecordRSP3(ByRes(3)), CStr(ap.daw), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 GoTo INIT_ERR_EXIT
             End If
@@ -241,7 +241,7 @@ Partial Module AbsControl
                 If sRet <> CRW_SUCCESS Then
                     GoTo INIT_ERR_EXIT
                     'レスポンスコードのチェック
-                ElseIf ByRes(2) <> RSP2OK And ByRes(3) <> RSP3OK Then
+                ElseIf ByRes(2) <> RSP2OK Or ByRes(3) <> RSP3OK Then
                     MessageBox.Show(CStr(ap.dbc) & getDecordRSP1(ByRes(1)) & CStr(ap.dai) & getDecordRSP2(ByRes(2)) & CStr(ap.daj) & getDecordRSP3(ByRes(3)), CStr(ap.daw), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     GoTo INIT_ERR_EXIT
                 End If
@@ -253,7 +253,7 @@ Partial Module AbsControl
             If sRet <> CRW_SUCCESS Then
                 GoTo INIT_ERR_EXIT
                 'レスポンスコードのチェック
-            ElseIf ByRes(2) <> RSP2OK And ByRes(3) <> RSP3OK Then
+            ElseIf ByRes(2) <> RSP2OK Or ByRes(3) <> RSP3OK Then
                 MessageBox.Show(CStr(ap.dbc) & getDecordRSP1(ByRes(1)) & CStr(ap.dai) & getDecordRSP2(ByRes(2)) & CStr(ap.daj) & getDecordRSP3(ByRes(3)), CStr(ap.daw), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 GoTo INIT_ERR_EXIT
 
@@ -263,7 +263,7 @@ Partial Module AbsControl
             If sRet <> CRW_SUCCESS Then
                 GoTo INIT_ERR_EXIT
                 'レスポンスコードのチェック
-            ElseIf ByRes(2) <> RSP2OK And ByRes(3) <> RSP3OK Then
+            ElseIf ByRes(2) <> RSP2OK Or ByRes(3) <> RSP3OK Then
                 MessageBox.Show(CStr(ap.dbc) & getDecordRSP1(ByRes(1)) & CStr(ap.dai) & getDecordRSP2(ByRes(2)) & CStr(ap.daj) & getDecordRSP3(ByRes(3)), CStr(ap.daw), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 GoTo INIT_ERR_EXIT
             End If
