@@ -872,7 +872,10 @@ Partial Public Class FormEkartePrescription
             For Each dr As DataRow In Me.ar_dt_pt_data.Rows
                 Dim pt_code As String = CStr(dr.Item(My.Resources.INI_PT_CODE))
                 Dim pt_name As String = CStr(dr.Item(My.Resources.INI_PT_ORIGINAL_NAME))
-                sql1.Append(My.Resources.SQL_UPDATE_HEAD & now_time & My.Resources.SQL_SET_PT_NAME & pt_name & My.Resources.SQL_WHERE_PT_CODE & pt_code & My.Resources.SQL_STATEMENT_END)
+                Dim p As String = "@p" & CStr(cmd.Parameters.Count)
+                sql1.Append(My.Resources.SQL_UPDATE_HEAD & now_time & My.Resources.SQL_SET_PT_NAME & p & My.Resources.SQL_WHERE_PT_CODE & p & "c" & My.Resources.SQL_STATEMENT_END)
+                cmd.Parameters.AddWithValue(p, pt_name)
+                cmd.Parameters.AddWithValue(p & "c", pt_code)
             Next
 
             cmd.CommandText = sql1.ToString
@@ -895,7 +898,10 @@ Partial Public Class FormEkartePrescription
             For Each dr As DataRow In Me.as_dt_drug_data.Rows
                 Dim drug_code As String = CStr(dr.Item(My.Resources.INI_DRUG_CODE))
                 Dim drug_name As String = CStr(dr.Item(My.Resources.INI_DRUG_IMPORT_DATE))
-                sql1.Append(My.Resources.SQL_UPDATE_HEAD & now_time & My.Resources.SQL_SET_DRUG_NAME & drug_name & My.Resources.SQL_WHERE_DRUG_CODE & drug_code & My.Resources.SQL_STATEMENT_END)
+                Dim p As String = "@p" & CStr(cmd.Parameters.Count)
+                sql1.Append(My.Resources.SQL_UPDATE_HEAD & now_time & My.Resources.SQL_SET_DRUG_NAME & p & My.Resources.SQL_WHERE_DRUG_CODE & p & "c" & My.Resources.SQL_STATEMENT_END)
+                cmd.Parameters.AddWithValue(p, drug_name)
+                cmd.Parameters.AddWithValue(p & "c", drug_code)
             Next
 
             cmd.CommandText = sql1.ToString
