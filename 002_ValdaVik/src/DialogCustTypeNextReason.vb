@@ -117,10 +117,12 @@ Public Class DialogCustTypeNextReason
                 MessageBoxButtons.YesNo, MessageBoxIcon.Information, _
                 MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 
-            Me.CreateCustTypeNextReasonMstData()
+            If Me.CreateCustTypeNextReasonMstData() Then
 
-            '結果を設定
-            MyBase.DialogResult = Windows.Forms.DialogResult.OK
+                '結果を設定
+                MyBase.DialogResult = Windows.Forms.DialogResult.OK
+
+            End If
 
         End If
 
