@@ -5,7 +5,7 @@ Partial Class DialogPvntAntibodyExam
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles c1fg_abt.CellChecked, c1fg_abt_result.OwnerDrawCell, lbl_guide_line.Paint
+    Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DialogPvntAntibodyExam))
         Me.pnl_btns = New System.Windows.Forms.Panel()
         Me.btn_ok = New System.Windows.Forms.Button()

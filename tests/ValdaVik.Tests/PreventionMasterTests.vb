@@ -206,6 +206,17 @@ Public Class PreventionMasterTests
         Assert.DoesNotContain(met, Function(m) m.StartsWith("SyntaxErrorException"))
     End Sub
 
+    ''' <summary>A repaint of the antibody dialog's guide line draws the line and leaves the dialog's controls as they are.</summary>
+    <Fact>
+    Public Sub AntibodyChecks_GuideLineRepaintKeepsTheControls()
+        Using dlg As New DialogPvntAntibodyExam, bmp As New Drawing.Bitmap(300, 50), g = Drawing.Graphics.FromImage(bmp)
+            Dim label = Member(Of Label)(dlg, "lbl_guide_line"), count = dlg.Controls.Count
+            GetType(Control).GetMethod("OnPaint", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(label, {New PaintEventArgs(g, label.ClientRectangle)})
+            Assert.Same(label, Member(Of Label)(dlg, "lbl_guide_line"))
+            Assert.Equal(count, dlg.Controls.Count)
+        End Using
+    End Sub
+
     ''' <summary>The heartworm list shows its two drugs with their next-visit kinds; an edit with no row
     ''' chosen is refused; the first drug is deleted and the other moves up; OK saves the list.</summary>
     <Fact>
