@@ -338,6 +338,17 @@ Partial Public Class DialogKensaItemAddEdit
         End If
     End Sub
 
+    Private Sub link_code_moveweb_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles link_code_moveweb.LinkClicked
+        ' The link's file in the help folder opens with the program its type is associated with; a
+        ' missing file is named in the message.
+        Dim path As String = System.IO.Path.GetFullPath(ClsConst.PATH_HELP_DIR & ap.jbb)
+        If Not System.IO.File.Exists(path) Then
+            MessageBox.Show(ap.jbc & path & ap.jbd, ap.jbe, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return
+        End If
+        System.Diagnostics.Process.Start(path)
+    End Sub
+
     ' コードの重複チェック
     Private Function input_code() As Boolean
         Dim str_code As String

@@ -5,7 +5,7 @@ Partial Class DialogKensaItemAddEdit
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles link_code_moveweb.LinkClicked
+    Private Sub InitializeComponent()
         Me.pnl_btns = New System.Windows.Forms.Panel()
         Me.btn_ok = New System.Windows.Forms.Button()
         Me.btn_cancel = New System.Windows.Forms.Button()

@@ -10627,6 +10627,30 @@ Namespace Global.W
             End Get
         End Property
 
+        Friend Shared ReadOnly Property jbb() As String
+            Get
+                Return ResourceManager.GetString("jbb", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jbc() As String
+            Get
+                Return ResourceManager.GetString("jbc", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jbd() As String
+            Get
+                Return ResourceManager.GetString("jbd", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property jbe() As String
+            Get
+                Return ResourceManager.GetString("jbe", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property jfh() As String
             Get
                 Return ResourceManager.GetString("jfh", resourceCulture)
