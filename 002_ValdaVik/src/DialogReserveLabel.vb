@@ -34,6 +34,10 @@ Partial Public Class DialogReserveLabel
                            W.ClsConst.CONN_STR_1)
             da_reserve_label.Fill(dt_Reserve) '読込み
         End Using
+        ' The fixed row (no 0) is written by every save itself, so it stays out of the working copy.
+        For Each dr_fixed As DataRow In dt_Reserve.Select("no = 0")
+            dt_Reserve.Rows.Remove(dr_fixed)
+        Next
 
         '一覧設定
         W.CommonModule.SetC1FlexGridBase(c1fg_rsvlbl)
