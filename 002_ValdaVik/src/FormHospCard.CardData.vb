@@ -186,7 +186,7 @@ Partial Public Class FormHospCard
     ''' <summary>
     ''' Tab index 1 can never be selected; any switch to it is cancelled here.
     ''' </summary>
-    Private Sub C1DockingTab1_SelectedIndexChanging(ByVal sender As Object, ByVal e As C1.Win.C1Command.SelectedIndexChangingEventArgs) Handles btn_ok.Click, C1DockingTab1.SelectedIndexChanging
+    Private Sub C1DockingTab1_SelectedIndexChanging(ByVal sender As Object, ByVal e As C1.Win.C1Command.SelectedIndexChangingEventArgs) Handles C1DockingTab1.SelectedIndexChanging
         If (e.NewIndex = 1) Then
             e.Cancel = True
         End If

@@ -255,11 +255,9 @@ Partial Public Class FormHospCard
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click, C1DockingTab1.SelectedIndexChanging
+    Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
         'デフォルトに上書き保存しますか？
         If MessageUtility.ShowMessageBox(WordConst.msg_overwrite_default, WordConst.Question, MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
-            ' This handler also runs on C1DockingTab1.SelectedIndexChanging, so changing the tab
-            ' asks the same overwrite question and can save and close the dialog.
             SaveDefaultData()
             'ダイアログを閉じる
             Me.DialogResult = System.Windows.Forms.DialogResult.OK

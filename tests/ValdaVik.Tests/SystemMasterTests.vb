@@ -102,6 +102,30 @@ Public Class SystemMasterTests
     End Sub
 
     <Fact>
+    Public Sub HospCard_OkAsksToOverwriteTheDefault_TheTabSwitchAsksNothing()
+        Using form As New ValdaVik.FormHospCard, d As New ModalDriver
+            FormEvents.Load(form)
+            Dim tab = Member(Of C1.Win.C1Command.C1DockingTab)(form, "C1DockingTab1")
+            Dim handle = tab.Handle
+            ' The second tab is refused, without a question.
+            tab.SelectedIndex = 1
+            Assert.Equal(0, tab.SelectedIndex)
+            Assert.Empty(d.Seen)
+            ' OK asks whether to overwrite the default; answered Cancel, the dialog stays open.
+            Dim ok = Member(Of Button)(form, "btn_ok")
+            Dim ex As Exception = Nothing
+            Try
+                GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ok, {EventArgs.Empty})
+            Catch e As Reflection.TargetInvocationException
+                ex = e.InnerException
+            End Try
+            Assert.Null(ex)
+            Assert.Equal({"MessageBoxForm"}, d.Seen.ToArray())
+            Assert.Equal(DialogResult.None, form.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Passwords_SetsTheAdminPassword_LockMenuStopsAtThePasswordCheckHiddenColumn()
         Sql("DELETE FROM MST_PW")
         Sql("INSERT INTO MST_PW (code, comment, admin, lock_menu_pw) VALUES ('', '', '', '')")
