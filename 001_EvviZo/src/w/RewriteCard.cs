@@ -468,9 +468,9 @@ namespace w
                 else
                 {
                     bool blnError = false;
-                    // Polls with CRWLEnq until RSP3 leaves RSP3WaitCard. RSP2 may be OK or
-                    // ReadError and RSP3 may be OK or WaitCard; any other pair ends the wait with
-                    // an error.
+                    // Polls with CRWLEnq until RSP3 leaves RSP3WaitCard. RSP2 may be OK, or
+                    // ReadError while RSP3 is still WaitCard, and RSP3 may be OK or WaitCard; any
+                    // other pair ends the wait with an error.
                     while (bytResponse[3] == RewriteCard.RSP3WaitCard)
                     {
                         System.Windows.Forms.Application.DoEvents();
@@ -517,7 +517,7 @@ namespace w
                                 blnError = true;
                                 break;
                             }
-                            else if (bytResponse[2] != RewriteCard.RSP2OK && bytResponse[2] != RewriteCard.RSP2ReadError ||
+                            else if (bytResponse[2] != RewriteCard.RSP2OK && (bytResponse[2] != RewriteCard.RSP2ReadError || bytResponse[3] != RewriteCard.RSP3WaitCard) ||
                                      bytResponse[3] != RewriteCard.RSP3OK && bytResponse[3] != RewriteCard.RSP3WaitCard)
                             {
                                 MessageBox.Show((string)(g.kk.zzk()) +

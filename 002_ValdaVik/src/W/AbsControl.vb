@@ -334,7 +334,7 @@ INIT_ERR_EXIT:
                 End If
 
                 '正常以外は読取エラー終了
-                If (ByRes(2) <> RSP2OK And ByRes(2) <> RSP2ReadError) Or (ByRes(3) <> RSP3OK And ByRes(3) <> RSP3WaitCard) Then
+                If (ByRes(2) <> RSP2OK And (ByRes(2) <> RSP2ReadError Or ByRes(3) <> RSP3WaitCard)) Or (ByRes(3) <> RSP3OK And ByRes(3) <> RSP3WaitCard) Then
                     MsgBox(CStr(ap.dbb) & getDecordRSP1(ByRes(1)) & CStr(ap.dai) & getDecordRSP2(ByRes(2)) & CStr(ap.daj) & getDecordRSP3(ByRes(3)) & CStr(ap.btu), MsgBoxStyle.Exclamation, ap.daw)
                     GoTo READ_ERR_EXIT
                 End If
