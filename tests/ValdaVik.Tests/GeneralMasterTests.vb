@@ -16,6 +16,8 @@ Public Class GeneralMasterTests
     <Fact>
     Public Sub Reserve_Labels_AddEditDeleteAndSave()
         Sql("DELETE FROM MST_RESERVE_LABEL")
+        ' The fixed row (no 0) an earlier save wrote is neither listed nor written twice.
+        Sql("INSERT INTO MST_RESERVE_LABEL (no, name, cl_no, sort_no) VALUES (0, N'', 0, 0)")
         Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 1, N'初診', 0, 1)")
         Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 2, N'再診', 0, 2)")
         Dim listed As Integer = 0
@@ -52,31 +54,6 @@ Public Class GeneralMasterTests
         Assert.Equal(0L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE name = N'再診'"))
         Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 3 AND name = N'手術' AND sort_no = 2"))
         Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 0"))
-    End Sub
-
-    <Fact>
-    Public Sub Reserve_Labels_SavedAgain_KeepsOneFixedRow()
-        Sql("DELETE FROM MST_RESERVE_LABEL")
-        Sql("INSERT INTO MST_RESERVE_LABEL (no, name, cl_no, sort_no) VALUES (0, N'', 0, 0)")
-        Sql("INSERT INTO MST_RESERVE_LABEL (kubun, no, name, cl_no, sort_no) VALUES (1, 1, N'初診', 0, 1)")
-        Dim listed As Integer = 0
-        Using main As New ValdaVik.FormMain, d As New ScreenDriver
-            d.On(Of ValdaVik.FormReserve)(Sub(f)
-                                               Press(f, "btn_reserve_label")
-                                               Press(f, "btn_close")
-                                           End Sub)
-            d.On(Of ValdaVik.DialogReserveLabel)(Sub(f)
-                                                      Dim grid = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_rsvlbl")
-                                                      listed = grid.Rows.Count - grid.Rows.Fixed
-                                                      d.Answers.Enqueue(DialogResult.Yes)
-                                                      Press(f, "btn_ok")
-                                                  End Sub)
-            d.RunHandler(main, "btn_YoyakuShochi1_Click")
-            Assert.Empty(d.Errors)
-        End Using
-        Assert.Equal(1, listed)
-        Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 0"))
-        Assert.Equal(1L, Value("SELECT COUNT(*) FROM MST_RESERVE_LABEL WHERE no = 1 AND sort_no = 1"))
     End Sub
 
     <Fact>
