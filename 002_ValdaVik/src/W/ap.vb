@@ -61,12 +61,6 @@ Namespace Global.W
             End Get
         End Property
 
-        Friend Shared ReadOnly Property AM() As String
-            Get
-                Return ResourceManager.GetString("AM", resourceCulture)
-            End Get
-        End Property
-
         Friend Shared ReadOnly Property ax() As String
             Get
                 Return ResourceManager.GetString("ax", resourceCulture)
@@ -13480,12 +13474,6 @@ Namespace Global.W
         Friend Shared ReadOnly Property Pharmacy_drugUsagUFlag() As String
             Get
                 Return ResourceManager.GetString("Pharmacy_drugUsagUFlag", resourceCulture)
-            End Get
-        End Property
-
-        Friend Shared ReadOnly Property PM() As String
-            Get
-                Return ResourceManager.GetString("PM", resourceCulture)
             End Get
         End Property
 
