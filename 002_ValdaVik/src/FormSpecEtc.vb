@@ -56,7 +56,7 @@ Public Class FormSpecEtc
                 End With
             End Using
 
-            ' This needs at least one row; with none, the empty Catch ends the handler and the log
+            ' This needs at least one row; with none, the Catch shows the error and the log
             ' dialog never opens.
             Dim dr As DataRow = dt.Rows(0)
             If CStr(dr.Item(W.ap.dmv)) <> "" Then
@@ -93,6 +93,7 @@ Public Class FormSpecEtc
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' dt is disposed only here, after the password dialog has finished with it.
             dt.Dispose()

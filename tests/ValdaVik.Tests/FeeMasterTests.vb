@@ -233,7 +233,7 @@ Public Class FeeMasterTests
     End Sub
 
     ''' <summary>The log sits behind the admin password: the password row's SELECT is hidden text, so
-    ''' the handler's own Catch ends it and neither the password prompt nor the log opens.</summary>
+    ''' the handler's own Catch shows the error and neither the password prompt nor the log opens.</summary>
     <Fact>
     Public Sub SpecEtc_Log_StopsAtHiddenPasswordQuery()
         Dim opened As Boolean = True
@@ -245,7 +245,7 @@ Public Class FeeMasterTests
                     f.Close()
                 End Sub)
             form.ShowDialog()
-            Assert.Equal(0, boxes.Count)
+            Assert.Equal(1, boxes.Count)
         End Using
         CheckErrors()
         Assert.False(opened)
