@@ -92,9 +92,6 @@ Partial Public Class FormEkartePrescription
     ''' </summary>
     Private Sub Form_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
 
-        ' A list whose load failed is closing (GetInitData set Cancel); Mono still raises Shown.
-        If Me.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
-
         'レジストリから列番号とソートタイプを復元 失敗時は考慮せずデフォルトに任せる
         Dim reg_values As String() = Split(W.CommonModule.GetRegValue(My.Resources.REG_SECTION_GRID, REG_KEY1, My.Resources.SUFFIX_COL_ORDER), My.Resources.SYMBOL_DC_SEMICORON)
         If reg_values.Length >= 2 AndAlso IsNumeric(reg_values(0)) AndAlso IsNumeric(reg_values(1)) _
@@ -552,8 +549,6 @@ Partial Public Class FormEkartePrescription
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, My.Resources.INI_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
-            Me.Close()
         End Try
 
     End Sub

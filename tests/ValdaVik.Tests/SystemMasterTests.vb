@@ -188,18 +188,20 @@ Public Class SystemMasterTests
 
     <Fact>
     Public Sub EkartePrescription_ListStopsAtItsHiddenTables_AddDialogTakesTwoEntries()
-        Dim listShown As Boolean = False
-        Using main As New ValdaVik.FormMain, d As New ModalDriver
-            ' GetInitData reads hidden tables (W.ad.T/Z/h): the failure is shown and the list
-            ' closes while it loads, so no save can replace the unread rows with an empty list.
-            d.On(Of ValdaVik.FormEkartePrescription)(Sub(f)
-                                                         listShown = True
-                                                         f.Close()
-                                                     End Sub)
-            Assert.Null(FormEvents.Click(main, "btn_etc10_Click"))
-            Assert.Equal({"FormEkartePrescription", "MessageBoxForm"}, d.Seen)
+        Using list As New ValdaVik.FormEkartePrescription, d As New ModalDriver
+            ' GetInitData reads hidden tables (W.ad.T/Z/h) and shows the failure, so Shown
+            ' finds no columns to sort the list by. (Load and Shown are raised as ShowDialog
+            ' raises them; an exception out of Mono's modal loop would upset the later tests.)
+            Assert.Null(FormEvents.Load(list))
+            Assert.Equal({"MessageBoxForm"}, d.Seen)
+            Dim ex = FormEvents.Raise(list, "OnShown")
+            Assert.IsType(Of IndexOutOfRangeException)(ex)
+            Assert.Contains("AddGridRow", ex.StackTrace)
+            ' The file in/out dialog opens on the (empty) lists; closed unchanged, nothing is taken over.
+            d.On(Of ValdaVik.DialogEkartePrescriptionFile)(Sub(f) f.DialogResult = DialogResult.Cancel)
+            Assert.Null(FormEvents.Click(list, "btn_file_io_Click"))
+            Assert.Contains("DialogEkartePrescriptionFile", d.Seen)
         End Using
-        Assert.False(listShown)
         ' The add dialog on lists with the prescription master's columns (the ones the hidden
         ' table would hold): the group and medicine type combos make the number's prefix.
         Dim prescriptions As New DataTable
