@@ -43,6 +43,7 @@ Partial Public Class FormHospCard
 
                 command.ExecuteNonQuery()
             Catch ex As Exception
+                Throw
             Finally
                 connection.Close()
             End Try

@@ -24,6 +24,8 @@ Partial Public Class FormHospCard
 
     Public Sub New()
         InitializeComponent()
+        rbtn_design_promiclos = rbtn_design_brinedex
+        pnl_design_promiclos = pnl_design_brinedex
     End Sub
 
     'Форма переопределяет dispose для очистки списка компонентов.

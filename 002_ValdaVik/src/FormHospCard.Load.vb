@@ -258,7 +258,12 @@ Partial Public Class FormHospCard
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
         'デフォルトに上書き保存しますか？
         If MessageUtility.ShowMessageBox(WordConst.msg_overwrite_default, WordConst.Question, MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
-            SaveDefaultData()
+            Try
+                SaveDefaultData()
+            Catch ex As Exception
+                MessageBox.Show(MessageUtility.GetErrorMessage(ex), GetMsg(MsgStr.CMNERROR), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End Try
             'ダイアログを閉じる
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()

@@ -87,9 +87,9 @@ Public Class SystemMasterTests
     Public Sub HospCard_LoadStopsWithoutTheDefaultRowItsHiddenSqlWouldWrite()
         Using form As New ValdaVik.FormHospCard, d As New ModalDriver
             ' The settings row is added through the readable SQL; the card's default row is
-            ' written by hidden SQL (W.ap), so reading it back finds none.
+            ' written by hidden SQL (W.ap), whose failure stops the load.
             Dim ex = FormEvents.Load(form)
-            Assert.IsType(Of IndexOutOfRangeException)(ex)
+            Assert.IsType(Of SqlClient.SqlException)(ex)
             Assert.Contains("ReadDefault", ex.StackTrace)
             ' The print looks for its layout file in the program's folder; with none there it says
             ' so and prints nothing.
@@ -111,16 +111,24 @@ Public Class SystemMasterTests
             tab.SelectedIndex = 1
             Assert.Equal(0, tab.SelectedIndex)
             Assert.Empty(d.Seen)
+            ' The front turned landscape lays its preview out landscape.
+            Member(Of RadioButton)(form, "rbtn_landscape_front").Checked = True
+            Assert.Equal(New Drawing.Size(364, 222), Member(Of Panel)(form, "pnl_preview_front").Size)
             ' OK asks whether to overwrite the default; answered Cancel, the dialog stays open.
+            ' Answered Yes, the save's hidden SQL (W.ap) fails: its error is shown and the dialog
+            ' stays open.
             Dim ok = Member(Of Button)(form, "btn_ok")
             Dim ex As Exception = Nothing
-            Try
-                GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ok, {EventArgs.Empty})
-            Catch e As Reflection.TargetInvocationException
-                ex = e.InnerException
-            End Try
+            For Each answer In {DialogResult.Cancel, DialogResult.Yes}
+                d.DefaultAnswer = answer
+                Try
+                    GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ok, {EventArgs.Empty})
+                Catch e As Reflection.TargetInvocationException
+                    ex = e.InnerException
+                End Try
+            Next
             Assert.Null(ex)
-            Assert.Equal({"MessageBoxForm"}, d.Seen.ToArray())
+            Assert.Equal({"MessageBoxForm", "MessageBoxForm", "MessageBoxForm"}, d.Seen.ToArray())
             Assert.Equal(DialogResult.None, form.DialogResult)
         End Using
     End Sub
