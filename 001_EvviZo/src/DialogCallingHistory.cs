@@ -216,8 +216,8 @@ namespace EvviZo
 
 		/// <summary>
 		/// Inserts the customer, then one pet per name, then a follow-up row, all in one
-		/// transaction; returns true only after Commit, and any exception rolls back every insert
-		/// and returns false.
+		/// transaction; returns true only after Commit, and any exception rolls back every insert,
+		/// shows its message and returns false.
 		/// </summary>
 		private bool registPmsCustPet(string cust_no, string cust_name_family, string cust_name_first, List<string> pet_name_list)
 		{
@@ -286,6 +286,7 @@ namespace EvviZo
 				catch (Exception ex)
 				{
 					cmd.Transaction.Rollback();
+					MessageBox.Show(ex.Message);
 
 					ret = false;
 				}
