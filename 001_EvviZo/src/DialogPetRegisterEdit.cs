@@ -441,9 +441,13 @@ namespace EvviZo
 				SqlDataAdapter adapter = new SqlDataAdapter((string)global::g.kk.ambm() + global::w.ac.TBL_FACEIMAGE, global::w.ac.ConnectionString1);
 				DataTable table = new DataTable();
 				adapter.Fill(table);
-				// The next number is the current row count plus one, so it can repeat an existing
-				// number if rows were ever deleted; any database error leaves the result at 1.
-				result = checked(table.Rows.Count + 1);
+				// The next number is one past the highest stored number (the first column, as
+				// GetFaceImagePath reads it), so deleted rows leave no number to repeat; any database
+				// error leaves the result at 1.
+				foreach (DataRow row in table.Rows)
+				{
+					result = Math.Max(result, checked(Conversions.ToInteger(row[0]) + 1));
+				}
 			}
 			catch (Exception)
 			{
