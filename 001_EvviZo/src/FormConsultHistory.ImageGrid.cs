@@ -135,15 +135,15 @@ namespace EvviZo
 					this.ImageGridTable.Columns.Add(modTacker.CLM_RE_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_UPD_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_DR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.ImageGridTable.Columns.Add(modTacker.CLM_INSPECTOR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
-					this.ImageGridTable.Columns.Add(modTacker.CLM_CONDITION_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_INSPECTOR_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_CONDITION_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_1, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_2, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_3, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_4, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_FIELD_5, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE_FILE_NAME, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
-					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE, Type.GetType(modTacker.PublicTypeName.SYSTEM_DATETIME));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE, typeof(byte[]));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_TREATMENT_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE_VIEW_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					// mzr gets the same column layout as ImageGridTable but no rows; both tables are built
