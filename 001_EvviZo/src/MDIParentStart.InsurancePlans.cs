@@ -280,7 +280,7 @@ namespace EvviZo
                         sqlCmd.ExecuteNonQuery();
                         sqlCmd.CommandText = "INSERT INTO " + Gs5_data.MST_RYOKIN + " Select * from MST_RYOKIN_BACK";
                         sqlCmd.ExecuteNonQuery();
-                        sqlCmd.CommandText = "UPDATE " + Gs5_data.MST_INS + " SET [保険会社_使用FLG] = $FFFF00";
+                        sqlCmd.CommandText = "UPDATE " + Gs5_data.MST_INS + " SET [保険会社_使用FLG] = 0xFFFF00";
                         sqlCmd.ExecuteNonQuery();
                     }
 
