@@ -1065,10 +1065,10 @@ namespace EvviZo {
         }
 
         private bool GetUserSettingFlag() {
-            if (this.dt_user_setting == null) {
+            if (this.dt_user_setting == null || this.dt_user_setting.Rows.Count == 0) {
                 this.LoadUserSetting();
             }
-            bool d = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(this.dt_user_setting.Rows[0][(string)global::g.kk.awor()]);
+            bool d = this.dt_user_setting.Rows.Count != 0 && Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(this.dt_user_setting.Rows[0][(string)global::g.kk.awor()]);
             bool f = d;
             return f;
         }
