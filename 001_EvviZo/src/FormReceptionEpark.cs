@@ -884,7 +884,7 @@ namespace EvviZo
 			if (listFlag) {
 				AddedKarteNoList_at_AddButton.Clear();
 			}
-			if (!RegisterPetsForCustomer(Conversions.ToInteger(dlg.customer_id), dlg.pet_name_list)) {
+			if (!RegisterPetsForCustomer(Conversions.ToInteger(dlg.customer_id), dlg.cust_no, dlg.pet_name_list)) {
 				return;
 			}
 			int customer_id = Conversions.ToInteger(dlg.customer_id);
@@ -937,7 +937,7 @@ namespace EvviZo
 			}
 		}
 
-		private bool RegisterPetsForCustomer(int customer_id, List<string> pet_name_list)
+		private bool RegisterPetsForCustomer(int customer_id, string cust_no, List<string> pet_name_list)
 		{
 			bool ret = false;
 			string cust_name = "";
@@ -958,7 +958,7 @@ namespace EvviZo
 				try {
 					string now = DateAndTime.Now.ToString((string)global::g.kk.zfl());
 					List<VisitorDataSet> visitors = new List<VisitorDataSet>();
-					List<string> karteNos = GetNextKarteNoList(customer_id, pet_name_list.Count);
+					List<string> karteNos = GetNextKarteNoList(customer_id, cust_no, pet_name_list.Count);
 					for (int idx = 0; idx <= pet_name_list.Count - 1; idx++) {
 						string karte_no = karteNos[idx];
 						com.CommandText = global::w.EtcFunction.BuildPetInsertSql(com, customer_id, karteNos[idx], pet_name_list[idx], now);
@@ -994,7 +994,7 @@ namespace EvviZo
 			return ret;
 		}
 
-		private List<string> GetNextKarteNoList(int customer_id, int count)
+		private List<string> GetNextKarteNoList(int customer_id, string cust_no, int count)
 		{
 			List<string> karteNoList = new List<string>();
 			DataTable tbl = new DataTable();
@@ -1008,9 +1008,11 @@ namespace EvviZo
 					adapter.Fill(tbl);
 				} catch (Exception ex) {
 					System.Windows.Forms.MessageBox.Show(ex.Message);
+					throw;
 				}
 			}
-			string lastKarteNo = Conversions.ToString(tbl.Rows[tbl.Rows.Count - 1][(string)global::g.kk.yhm()]);
+			// A customer with no pets yet starts at the first number, as a new customer does.
+			string lastKarteNo = tbl.Rows.Count == 0 ? cust_no + "-0" : Conversions.ToString(tbl.Rows[tbl.Rows.Count - 1][(string)global::g.kk.yhm()]);
 			int lastNo = Conversions.ToInteger(lastKarteNo.Split('-')[1]);
 			string custNo = lastKarteNo.Split('-')[0];
 			for (int idx = 0; idx <= count - 1; idx++) {
