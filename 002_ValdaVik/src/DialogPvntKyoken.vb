@@ -232,7 +232,7 @@ Public Class DialogPvntKyoken
                 Dim p_seq As Integer = CInt(p_hc_row(COL_ID))
                 Dim p_name As String = CStr(p_hc_row(COL_NAME))
                 Dim p_id As Integer = CInt(p_hc_row(COL_ID_REF))
-                Dim p_ryaku As String = If(IsNumeric(p_hc_row(COL_NAME_RYAKU)), CStr(p_hc_row(COL_NAME_RYAKU)), "")
+                Dim p_ryaku As String = If(IsDBNull(p_hc_row(COL_NAME_RYAKU)), "", CStr(p_hc_row(COL_NAME_RYAKU)))
 
                 ' The item order follows the grid columns, and the first cell is left blank.
                 Dim items() As Object = {"", p_seq, p_name, p_id, p_ryaku}

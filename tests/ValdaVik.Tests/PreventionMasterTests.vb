@@ -292,12 +292,12 @@ Public Class PreventionMasterTests
         Assert.StartsWith("MSG MessageBoxForm|", Assert.Single(met))
     End Sub
 
-    ''' <summary>The health centres: the two stored centres are listed; an edit with no row chosen is
+    ''' <summary>The health centres: the two stored centres are listed with their abbreviations; an edit with no row chosen is
     ''' refused; the add dialog refuses an empty name, then adds a centre; OK saves the list in its order.</summary>
     <Fact>
     Public Sub Rabies_HealthCentres_ListAddSave()
         Sql("DELETE FROM MST_PVNT_HEALTH_CENTER")
-        Sql("INSERT INTO MST_PVNT_HEALTH_CENTER (hc_id, hc_name, hc_seq) VALUES (1, N'中央保健所', 1), (2, N'北保健所', 2)")
+        Sql("INSERT INTO MST_PVNT_HEALTH_CENTER (hc_id, hc_name, hc_seq, hc_ryaku) VALUES (1, N'中央保健所', 1, N'中央'), (2, N'北保健所', 2, NULL)")
         Dim listed As String() = Nothing
         Using main As New FormMain, d As New ScreenDriver
             d.On(Of FormPvntKyoken)(Sub(f)
@@ -311,7 +311,7 @@ Public Class PreventionMasterTests
                                              End Sub)
             d.On(Of DialogPvntKyoken)(Sub(k)
                                           Dim grid = Member(Of C1FlexGrid)(k, "c1fg_hc")
-                                          listed = GridColumn(grid, "hc_name")
+                                          listed = GridColumn(grid, "hc_name").Concat(GridColumn(grid, "hc_ryaku")).ToArray()
                                           grid.Row = -1
                                           Press(k, "btn_edit_item")
                                           Press(k, "btn_add_item")
@@ -323,7 +323,7 @@ Public Class PreventionMasterTests
             Assert.Empty(Origins(d))
             Assert.Equal({"MessageBoxForm|確認|行を選択してください。", "MessageBoxForm|確認|保健所の一覧を登録します。よろしいですか？"}, d.Messages)
         End Using
-        Assert.Equal({"中央保健所", "北保健所"}, listed)
+        Assert.Equal({"中央保健所", "北保健所", "中央", ""}, listed)
         Assert.Equal({"中央保健所|1", "北保健所|2", "南保健所|3"}, RowTexts("SELECT hc_name, hc_seq FROM MST_PVNT_HEALTH_CENTER ORDER BY hc_seq"))
     End Sub
 
