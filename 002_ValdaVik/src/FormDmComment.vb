@@ -316,7 +316,6 @@ Public Class FormDmComment
         With Me.c1fg_comment 'コメント
 
             Dim type_name As String = CStr(c1fg_type.Item(c1fg_type.Row, "コメント種別"))
-            Dim syo As String = CStr(.Item(.Row, COL_CO_SYO)) ' Dmコメント
 
             ' 選択行がヘッダーや、データの無い行を選択中の場合は処理終了
             If .Row < .Rows.Fixed Then
@@ -326,6 +325,7 @@ Public Class FormDmComment
                                 MessageBoxIcon.Information)
                 Exit Sub
             End If
+            Dim syo As String = CStr(.Item(.Row, COL_CO_SYO)) ' Dmコメント
 
             ' 削除確認ダイアログ
             Dim result As DialogResult = MessageBox.Show(NOTICE_DELETE_CHECK & syo & NOTICE_DELETE_CHECK2, _

@@ -269,7 +269,9 @@ Public Class LabAndPrintTests
             d.On(Of ValdaVik.FormDmComment)(Sub(f)
                                                 Dim grid = Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_comment")
                                                 listed = CStr(Member(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_type")(1, 0)) & "|" & CStr(grid(grid.Rows.Fixed, "TITLE"))
-                                                ' The kind's only comment cannot be deleted.
+                                                ' With no comment chosen delete asks for one; the kind's only comment cannot be deleted.
+                                                grid.Row = -1
+                                                Press(f, "btn_dm_co_delete")
                                                 grid.Row = grid.Rows.Fixed
                                                 Press(f, "btn_dm_co_delete")
                                                 Press(f, "btn_dm_co_add")
@@ -282,12 +284,13 @@ Public Class LabAndPrintTests
                                                     Member(Of TextBox)(a, "tbx_comment").Text = "お待ちしております"
                                                     Press(a, "btn_ok")
                                                 End Sub)
-            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.Yes}
+            For Each answer In {DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes}
                 d.Answers.Enqueue(answer)
             Next
             d.RunHandler(main, "btn_RenrakuKokuchi1_Click")
             Assert.Empty(d.Errors)
-            Assert.Equal({"MessageBoxForm|削除の確認|「ワクチンのお知らせ」を削除します。よろしいですか？",
+            Assert.Equal({"MessageBoxForm|DMコメント|コメントを選択してください。",
+                          "MessageBoxForm|削除の確認|「ワクチンのお知らせ」を削除します。よろしいですか？",
                           "MessageBoxForm|DMコメント|コメント種別ごとに1件以上のコメントが必要です。",
                           "MessageBoxForm|保存の確認|DMコメントを保存します。よろしいですか？"}, d.Messages)
         End Using
