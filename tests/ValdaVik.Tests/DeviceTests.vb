@@ -31,10 +31,15 @@ Public Class DeviceTests
                     Press(dialog, "btn_close")
                 End Sub)
             ' The screen's Load stops at its hidden corner query (next test), so its white-card test print
-            ' button is pressed as its handler, with the reader's port the screen would have read.
-            form.GetType().GetProperty("PortNo", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(form, "COM3")
+            ' button is pressed as its handler, with the reader's port the screen would have read. With no
+            ' port chosen it only says so.
+            Dim portNo As PropertyInfo = form.GetType().GetProperty("PortNo", BindingFlags.Instance Or BindingFlags.NonPublic)
+            portNo.SetValue(form, "")
             Invoke(form, "btn_prt_test_white_Click", form, EventArgs.Empty)
-            Assert.Equal(0, driver.Boxes)
+            Assert.Equal(1, driver.Boxes)
+            portNo.SetValue(form, "COM3")
+            Invoke(form, "btn_prt_test_white_Click", form, EventArgs.Empty)
+            Assert.Equal(1, driver.Boxes)
         End Using
         ' The magnetic track holds the test text; the second read brought it back.
         Assert.Equal("ABS-V31 テスト印字", System.Text.Encoding.GetEncoding("shift_jis").GetString(File.ReadAllBytes(Path.Combine(cardDir, "ABS1231.card"))).Trim())
@@ -42,6 +47,31 @@ Public Class DeviceTests
         ' The 13 preview lines went to the card's surface, one print call each.
         Assert.Equal(13, File.ReadAllLines(Path.Combine(cardDir, "ABS1231.print")).Length)
         Assert.Contains("CRWLDischargeCard", File.ReadAllText(Path.Combine(cardDir, "ABS1231.log")))
+    End Sub
+
+    <Fact>
+    Public Sub RewriteCleaning_PutsOutACardLeftInTheReader_AndFreesCloseAfterAFailure()
+        ' The reader is opened with the rewrite card screen's port, and a card is read and left in it.
+        Dim abs As Type = GetType(ValdaVik.FormRewriteCard).Assembly.GetType("W.AbsControl")
+        Using form As New ValdaVik.FormRewriteCard
+            Invoke(form, "SetParaPrintTest", "COM3")
+        End Using
+        abs.GetMethod("setInitReWriteABS").Invoke(Nothing, {56S})
+        abs.GetMethod("setCardInReWriteABS").Invoke(Nothing, {""})
+        Using dialog As New ValdaVik.DialogRewriteCleaning, driver As New DeviceDriver
+            dialog.Show()
+            Press(dialog, "btn_cleaning")
+            ' The card was put out before the cleaning began.
+            Dim log As String = File.ReadAllText(Path.Combine(cardDir, "ABS1231.log"))
+            Assert.InRange(log.IndexOf("CRWLDischargeCard"), log.IndexOf("card read"), log.IndexOf("CRWLCleaning"))
+            ' The reader drops out while a second cleaning waits for its card: the failure is told and Close works again.
+            Dim close As Button = Field(Of Button)(dialog, "btn_close")
+            AddHandler close.EnabledChanged, Sub() If Not close.Enabled Then abs.GetMethod("CRWTerminate").Invoke(Nothing, Nothing)
+            Press(dialog, "btn_cleaning")
+            Assert.Equal(1, driver.Boxes)
+            Assert.True(close.Enabled)
+            Press(dialog, "btn_close")
+        End Using
     End Sub
 
     <Fact>

@@ -527,7 +527,7 @@ REJECT_ERR_EXIT:
                 GoTo ERR_EXIT
             End If
 
-            If ByRes(1) <> RSP2OK Then
+            If ByRes(0) <> RSP1NonCard Then
                 dispStatus.Text = CStr(ap.dak)
                 Application.DoEvents()
                 'Ｃｌｏｓｅ
@@ -667,6 +667,8 @@ CANCEL_EXIT:
             Return 0
 
 ERR_EXIT:
+            sBln_Cleaning = False   'クリーニング中フラグOFF
+            btn_close.Enabled = True
 
             ' A session that InitReWrite fully set up (RWInitFlag True) is left open here. Only a
             ' half-initialized active session is terminated.
