@@ -210,7 +210,7 @@ Partial Public Class FormImgCategory
         Dim new_id As Integer = If(dt_large_grp.Rows.Count = 0, 1, _
             CInt(dt_large_grp.Select( _
             Nothing _
-            , SCol_LgID & " DESC" _
+            , SCol_LgCode & " DESC" _
             )(0).Item(SCol_LgCode)) + 1)
 
         Dim dr As DataRow = dt_large_grp.NewRow()
@@ -236,7 +236,7 @@ Partial Public Class FormImgCategory
         Dim new_id As Integer = If(dt_small_grp.Rows.Count = 0, 1, _
             CInt(dt_small_grp.Select( _
             Nothing _
-            , SCol_MdID & " DESC" _
+            , SCol_MdCode & " DESC" _
             )(0).Item(SCol_MdCode)) + 1)
 
         Dim dr As DataRow = dt_small_grp.NewRow()

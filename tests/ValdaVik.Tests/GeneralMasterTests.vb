@@ -207,7 +207,8 @@ Public Class GeneralMasterTests
         Sql("DELETE FROM MST_IMG_CATEGORY; DELETE FROM MST_IMG_LARGE_GRP; DELETE FROM MST_IMG_SMALL_GRP; DELETE FROM MST_IMG_OTHER_GRP")
         Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1), (2, N'エコー', 2)")
         Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0), (2, 2, N'腹部', 1, 0)")
-        Dim listed As String = Nothing, larges As String = Nothing, smalls As String = Nothing
+        Sql("INSERT INTO MST_IMG_SMALL_GRP (img_small_grp_id, img_large_grp_id, img_small_grp, disp_order, delete_flag) VALUES (1, 2, N'肝臓', 2, 0), (2, 2, N'腎臓', 1, 0)")
+        Dim listed As String = Nothing, larges As String = Nothing, smalls As String = Nothing, newSmall As Integer
         Dim stopped As Exception = Nothing, smallStop As Exception = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormImgCategory)(Sub(f)
@@ -218,6 +219,7 @@ Public Class GeneralMasterTests
                                                    ' The new large group gets its first small group, whose grid reads its code column
                                                    ' by a hidden name (W.ap): its SelChange stops there.
                                                    stopped = ScreenDriver.Cause(Assert.ThrowsAny(Of Exception)(Sub() Press(f, "btn_large_grp_add")))
+                                                   newSmall = CInt(Box(Of DataTable)(f, "dt_small_grp").Select("img_small_grp = ''")(0)("img_small_grp_id"))
                                                    larges = String.Join("|", Enumerable.Range(large.Rows.Fixed, large.Rows.Count - large.Rows.Fixed).Select(Function(r) CStr(large(r, "img_large_grp"))))
                                                    ' A small group under the first large group: its dialog adds it, and the grid stops
                                                    ' at the same hidden code column.
@@ -253,6 +255,8 @@ Public Class GeneralMasterTests
         End Using
         Assert.Equal("レントゲン|エコー", listed)
         Assert.Equal("胸部|四肢", larges)
+        ' Its first small group takes the next free code, above the highest code in use.
+        Assert.Equal(3, newSmall)
         Assert.IsType(Of InvalidCastException)(stopped)
         Assert.Contains("c1fg_small_grp_SelChange", stopped.StackTrace)
         Assert.Equal("肺野", smalls)
