@@ -146,6 +146,7 @@ namespace EvviZo
 					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE, typeof(byte[]));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_TREATMENT_MEMO, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
 					this.ImageGridTable.Columns.Add(modTacker.CLM_IMAGE_VIEW_DATE, Type.GetType(modTacker.PublicTypeName.SYSTEM_STRING));
+					this.ImageGridTable.Columns.Add(modTacker.CLM_SEQ, typeof(int));
 					// mzr gets the same column layout as ImageGridTable but no rows; both tables are built
 					// once and then only cleared on later calls, so the grid keeps binding to the
 					// same instances.
@@ -312,6 +313,7 @@ namespace EvviZo
 					ndr[modTacker.CLM_IMAGE] = RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_IMAGE]);
 					ndr[modTacker.CLM_IMAGE_VIEW_DATE] = RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_MEMO_VIEW_DATE]);
 					ndr[modTacker.CLM_TREATMENT_MEMO] = RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_TREATMENT_MEMO]);
+					ndr[modTacker.CLM_SEQ] = RuntimeHelpers.GetObjectValue(dr[modTacker.CLM_SEQ]);
 
                     this.ImageGridTable.Rows.Add(ndr);
 				}
