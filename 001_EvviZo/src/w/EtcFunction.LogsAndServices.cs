@@ -511,7 +511,7 @@ namespace w
         /// empty argument reuses the value left by an earlier call. Both are reset only after a
         /// successful insert.
         /// </summary>
-        internal static void WriteEventLog(int iEvent, string scmdName, int iState, string sWstr1, string sWstr2, string sWstr3, string sWstr4, string sWstr5, decimal iWdata)
+        internal static void WriteEventLog(int iEvent, string scmdName, int iState, string sWstr1, string sWstr2, string sWstr3, string sWstr4, string sWstr5, decimal iWdata, string sTestTime, string sPaFileType)
         {
             try
             {
@@ -545,6 +545,7 @@ namespace w
                 stringBuilder.Append(",[POINT_NO]");
                 stringBuilder.Append(") VALUES (");
                 stringBuilder.Append("@PC_NICKNAME");
+                stringBuilder.Append(",@TEST_TIME");
                 // iEvent, iState and iWdata are written into the SQL text as literals, not
                 // parameters. Only numeric types are used, so the text is a number.
                 stringBuilder.Append("," + Conversions.ToString(iEvent));
@@ -556,6 +557,7 @@ namespace w
                 stringBuilder.Append(",@SPEC_ID");
                 stringBuilder.Append(",@USR_NO");
                 stringBuilder.Append(",@PATH_CODE");
+                stringBuilder.Append(",@PA_FILE_TYPE");
                 stringBuilder.Append("," + Conversions.ToString(iWdata));
                 stringBuilder.Append(")");
                 SqlConnection sqlConnection = new SqlConnection(ac.ConnectionString1);
@@ -575,6 +577,8 @@ namespace w
                     sqlCommand.Parameters.AddWithValue("@SPEC_ID", (object)sWstr3 ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@USR_NO", (object)sWstr4 ?? DBNull.Value);
                     sqlCommand.Parameters.AddWithValue("@PATH_CODE", (object)sWstr5 ?? DBNull.Value);
+                    sqlCommand.Parameters.AddWithValue("@TEST_TIME", (object)sTestTime ?? DBNull.Value);
+                    sqlCommand.Parameters.AddWithValue("@PA_FILE_TYPE", (object)sPaFileType ?? DBNull.Value);
                     sqlCommand.ExecuteNonQuery();
                 }
                 finally
