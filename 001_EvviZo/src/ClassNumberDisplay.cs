@@ -223,6 +223,8 @@ namespace EvviZo
 
         private void AloReadCom_DataReceived(object sender, SerialDataReceivedEventArgs e)
         {
+            // An event still queued when Finish released the port finds the field null and has nothing to read.
+            if (AloReadCom == null) return;
             // Reads exactly the bytes buffered at this moment. A frame can be split across several
             // events, so each event only sees part of it.
             byte[] array = new byte[unchecked(AloReadCom.BytesToRead - 1 + 1)];

@@ -263,6 +263,14 @@ namespace EvviZo.Tests.Jobs
 		}
 
 		[Fact]
+		public void NumberDisplayDataQueuedAfterFinishIsIgnored()
+		{
+			// After Finish the adapter's port field is null; a data-received event still queued then reads nothing.
+			ClassNumberDisplay display = new ClassNumberDisplay("", "COM9");
+			Reflect.Call(display, "AloReadCom_DataReceived", null, null);
+		}
+
+		[Fact]
 		public void TCardReadsTheCardText()
 		{
 			MDIParentStart main = Reflect.ShowScreen(MDIParentStart.MODE_HOME);
