@@ -236,7 +236,7 @@ Partial Public Class FormRewriteCard
                 Dim arg_pos As String = pos_x & "" & pos_y
                 Dim arg_cono As String = cono
                 Dim arg_kind As String = kind
-                proc.StartInfo.Arguments = "" & arg_a & "" & arg_b & "" & arg_pos & "" & arg_cono & "" & arg_kind & ""
+                proc.StartInfo.Arguments = "" & arg_a & "" & arg_b & "" & arg_pos & "" & arg_cono & "" & arg_kind & "" & text & ""
                 proc.Start()
                 ' This blocks the form until the tool exits.
                 proc.WaitForExit()
