@@ -92,9 +92,10 @@ Public Class DialogImgSmallGrpAddEdit
              CInt(Me.mtable.Select(Nothing, COL_NAME.DISP_ORDER & " DESC")(0).Item(TABLE_IMG_SMALL_GRP.disp_order)) + 1)
             new_row.Item(TABLE_IMG_SMALL_GRP.img_large_grp_id) = mlarge_grp_id
             new_row.Item(TABLE_IMG_SMALL_GRP.img_small_grp) = Me.tbx_small_grp.Text
-            ' The number is the count of rows under this main group plus one, deleted rows
-            ' included. For example, 3 such rows give 4.
-            new_row.Item(TABLE_IMG_SMALL_GRP.img_small_grp_id) = Me.mtable.Select(COL_NAME.PARENT_ID & mlarge_grp_id).Count + 1
+            ' The code is the highest code in the whole table plus one, deleted rows included, so
+            ' it repeats no other main group's code. For example, a highest code of 7 gives 8.
+            new_row.Item(TABLE_IMG_SMALL_GRP.img_small_grp_id) = If(Me.mtable.Rows.Count = 0, 1, _
+             CInt(Me.mtable.Select(Nothing, TABLE_IMG_SMALL_GRP.img_small_grp_id & " DESC")(0).Item(TABLE_IMG_SMALL_GRP.img_small_grp_id)) + 1)
             ' This only changes the in-memory table.
             Me.mtable.Rows.Add(new_row)
         Else

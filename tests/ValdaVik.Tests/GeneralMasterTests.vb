@@ -208,7 +208,7 @@ Public Class GeneralMasterTests
         Sql("INSERT INTO MST_IMG_CATEGORY (img_category_id, img_category, disp_order) VALUES (1, N'レントゲン', 1), (2, N'エコー', 2)")
         Sql("INSERT INTO MST_IMG_LARGE_GRP (img_large_grp_id, img_category_id, img_large_grp, disp_order, delete_flag) VALUES (1, 1, N'胸部', 1, 0), (2, 2, N'腹部', 1, 0)")
         Sql("INSERT INTO MST_IMG_SMALL_GRP (img_small_grp_id, img_large_grp_id, img_small_grp, disp_order, delete_flag) VALUES (1, 2, N'肝臓', 2, 0), (2, 2, N'腎臓', 1, 0)")
-        Dim listed As String = Nothing, larges As String = Nothing, smalls As String = Nothing, newSmall As Integer
+        Dim listed As String = Nothing, larges As String = Nothing, smalls As String = Nothing, newSmall As Integer, addedSmall As Integer
         Dim stopped As Exception = Nothing, smallStop As Exception = Nothing
         Using main As New ValdaVik.FormMain, d As New ScreenDriver
             d.On(Of ValdaVik.FormImgCategory)(Sub(f)
@@ -227,6 +227,7 @@ Public Class GeneralMasterTests
                                                    smallStop = ScreenDriver.Cause(Assert.ThrowsAny(Of Exception)(Sub() Press(f, "btn_small_grp_add")))
                                                    Dim small = Box(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "c1fg_small_grp")
                                                    smalls = String.Join("|", Enumerable.Range(small.Rows.Fixed, small.Rows.Count - small.Rows.Fixed).Select(Function(r) CStr(small(r, "img_small_grp"))))
+                                                   addedSmall = CInt(Box(Of DataTable)(f, "dt_small_grp").Select("img_small_grp = '肺野'")(0)("img_small_grp_id"))
                                                    Press(f, "btn_ok")
                                                    Press(f, "btn_cancel")
                                                End Sub)
@@ -260,6 +261,8 @@ Public Class GeneralMasterTests
         Assert.IsType(Of InvalidCastException)(stopped)
         Assert.Contains("c1fg_small_grp_SelChange", stopped.StackTrace)
         Assert.Equal("肺野", smalls)
+        ' The dialog's small group also takes a free code, not one another large group's small group holds.
+        Assert.Equal(4, addedSmall)
         Assert.IsType(Of InvalidCastException)(smallStop)
         Assert.Equal({"1|1|胸部", "2|2|腹部"}, RowTexts("SELECT img_large_grp_id, img_category_id, img_large_grp FROM MST_IMG_LARGE_GRP ORDER BY img_large_grp_id"))
     End Sub
